@@ -1,0 +1,6 @@
+namespace IxleZa.Backup
+{
+    public class BackupRecordTwo
+    {
+    }
+}

@@ -1,0 +1,3 @@
+Public Class Placeholder
+
+End Class

@@ -1,0 +1,21 @@
+''' <summary>
+''' This enumerator contains where to search when looking up
+''' </summary>
+Public Enum SearchOptions
+    ''' <summary>
+    ''' Search through all data where the stored value starts with the entered value
+    ''' </summary>
+    StartWith
+    ''' <summary>
+    ''' Search through all data where the stored value ends with the entered value
+    ''' </summary>
+    EndsWith
+    ''' <summary>
+    ''' Search through all data where the stored value contains the entered value
+    ''' </summary>
+    Contains
+    ''' <summary>
+    ''' Search through all data that matches the entered value exactly
+    ''' </summary>
+    Exact
+End Enum

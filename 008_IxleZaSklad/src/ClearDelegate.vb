@@ -1,0 +1,4 @@
+''' <summary>
+''' Takes no arguments and returns nothing; any matching Sub fits.
+''' </summary>
+Friend Delegate Sub ClearDelegate()

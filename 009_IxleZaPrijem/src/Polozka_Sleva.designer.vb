@@ -1,0 +1,54 @@
+Partial Class Polozka_Sleva
+    Inherits Ixleza.Controls.IForm
+
+    Friend WithEvents TbMain As Ixleza.Controls.ITabControl
+    Friend WithEvents TbPoznamka As Ixleza.Controls.ITabControl
+    Friend WithEvents UltraTabControl1 As Ixleza.Controls.ITabControl
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraLabel1 As Ixleza.Controls.ILabel
+    Public WithEvents Label1 As Ixleza.Controls.ILabel
+    Public WithEvents Label4 As Ixleza.Controls.ILabel
+    Friend WithEvents nm_Cena_PoSleve_Cizi As Ixleza.Controls.INumericEditor
+    Friend WithEvents nm_Cena_MJ_Cizi As Ixleza.Controls.INumericEditor
+    Friend WithEvents nm_Sleva_Castka_Cizi As Ixleza.Controls.INumericEditor
+    Friend WithEvents nm_Sleva_Procenta As Ixleza.Controls.INumericEditor
+    Friend WithEvents nm_Cena_Celkem_Cizi As Ixleza.Controls.INumericEditor
+    Friend WithEvents nm_Cena_PoSleve_SDPH_Cizi As Ixleza.Controls.INumericEditor
+    Friend WithEvents nm_Cena_MJ As Ixleza.Controls.INumericEditor
+    Friend WithEvents nm_Cena_Celkem As Ixleza.Controls.INumericEditor
+    Friend WithEvents nm_Cena_PoSleve As Ixleza.Controls.INumericEditor
+    Friend WithEvents nm_Sleva_Castka As Ixleza.Controls.INumericEditor
+    Friend WithEvents nm_Cena_PoSleve_SDPH As Ixleza.Controls.INumericEditor
+    Friend WithEvents nm_Cena_MJ_PoSleve_Cizi As Ixleza.Controls.INumericEditor
+    Public WithEvents Label9 As Ixleza.Controls.ILabel
+    Friend WithEvents nm_Cena_MJ_PoSleve As Ixleza.Controls.INumericEditor
+    Friend WithEvents UltraLabel3 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_Cizi4 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_4 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_Cizi6 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_6 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_Cizi5 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_Cizi3 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_Cizi2 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_Cizi1 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_2 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_3 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_1 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena_5 As Ixleza.Controls.ILabel
+    Friend WithEvents LblKurz_1 As Ixleza.Controls.ILabel
+    Friend WithEvents LblKurz_3 As Ixleza.Controls.ILabel
+    Friend WithEvents LblKurz_4 As Ixleza.Controls.ILabel
+    Friend WithEvents LblKurz_5 As Ixleza.Controls.ILabel
+    Friend WithEvents LblKurz_6 As Ixleza.Controls.ILabel
+    Friend WithEvents LblKurz_2 As Ixleza.Controls.ILabel
+    Friend WithEvents BtnStorno As Ixleza.Controls.IStandardButton
+    Friend WithEvents BtnOK As Ixleza.Controls.IStandardButton
+    Friend WithEvents BtnRetry As Ixleza.Controls.IStandardButton
+    Friend WithEvents Label13 As Ixleza.Controls.ILabel
+    Friend WithEvents BtnCiSluzby As Ixleza.Controls.IStandardButton
+    Public WithEvents CboSluzba As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents BtnPredkontace As Ixleza.Controls.IStandardButton
+    Friend WithEvents InfoLabel1 As Core.InfoLabel
+    Friend WithEvents BtnCleneniDPH As Ixleza.Controls.IStandardButton
+End Class

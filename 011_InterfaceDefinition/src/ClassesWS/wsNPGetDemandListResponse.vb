@@ -1,0 +1,21 @@
+Imports System.Runtime.Serialization
+
+Namespace ClassesWS
+    ''' <summary>
+    ''' The demand list travels as one String in Value, not as typed items.
+    ''' </summary>
+    <DataContract()> _
+    Public Class wsNPGetDemandListResponse
+
+        Sub New(ByVal v As String, ByVal s As wsResponse)
+            Value = v
+            Status = s
+        End Sub
+        <DataMember()> _
+        Public Value As String
+        <DataMember()> _
+        Public Status As wsResponse
+
+    End Class
+
+End Namespace

@@ -1,0 +1,69 @@
+Namespace TecDocProxy
+
+    ''' <summary>
+    ''' Same members as MotorByIdsRequest, except that motorIds is a StringList. Nothing here checks
+    ''' that each string holds a number.
+    ''' </summary>
+    <System.Serializable(), _
+    System.Diagnostics.DebuggerStepThrough(), _
+    System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1"), _
+    System.Xml.Serialization.SoapTypeAttribute([Namespace]:="http://motorselection.datatype.tocinterface.cat.tecdoc.net"), _
+    System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class MotorByIdsStringListRequest
+
+        Private motorIdsField As StringList
+
+        Private providerField As Integer
+
+        Private countryField As String
+
+        Private langField As String
+
+        ''' <summary>
+        ''' A Nothing list goes out as a nil element, and this class does not reject an empty or
+        ''' duplicate list.
+        ''' </summary>
+        <System.Xml.Serialization.SoapElementAttribute(IsNullable:=True)> _
+        Public Property motorIds() As StringList
+            Get
+                Return Me.motorIdsField
+            End Get
+            Set(ByVal value As StringList)
+                Me.motorIdsField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' provider is always sent, as 0 when unset.
+        ''' </summary>
+        Public Property provider() As Integer
+            Get
+                Return Me.providerField
+            End Get
+            Set(ByVal value As Integer)
+                Me.providerField = value
+            End Set
+        End Property
+
+        <System.Xml.Serialization.SoapElementAttribute(IsNullable:=True)> _
+        Public Property country() As String
+            Get
+                Return Me.countryField
+            End Get
+            Set(ByVal value As String)
+                Me.countryField = value
+            End Set
+        End Property
+
+        <System.Xml.Serialization.SoapElementAttribute(IsNullable:=True)> _
+        Public Property lang() As String
+            Get
+                Return Me.langField
+            End Get
+            Set(ByVal value As String)
+                Me.langField = value
+            End Set
+        End Property
+    End Class
+
+End Namespace

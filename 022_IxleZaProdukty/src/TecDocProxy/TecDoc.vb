@@ -1,0 +1,3 @@
+Namespace TecDocProxy
+
+End Namespace

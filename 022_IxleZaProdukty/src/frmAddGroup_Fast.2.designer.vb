@@ -1,0 +1,60 @@
+Partial Class frmAddGroup_Fast
+    Inherits Ixleza.Controls.IForm
+
+    Friend WithEvents Label16 As Ixleza.Controls.ILabel
+    Friend WithEvents TxtSkupina As Ixleza.Controls.ITextEditor
+    Friend WithEvents UltraLabel1 As Ixleza.Controls.ILabel
+    Friend WithEvents txtTecDocKod As Ixleza.Controls.ITextEditor
+    Friend WithEvents UltraLabel2 As Ixleza.Controls.ILabel
+    Friend WithEvents cboZnacka As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents txtTecDocBrandID As Ixleza.Controls.ITextEditor
+    Friend WithEvents UltraLabel3 As Ixleza.Controls.ILabel
+    Friend WithEvents cboNazev As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents cboSortiment As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents cboProdPodskupina As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents cboProdSkupina As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents UltraLabel4 As Ixleza.Controls.ILabel
+    Friend WithEvents UltraLabel5 As Ixleza.Controls.ILabel
+    Friend WithEvents UltraLabel6 As Ixleza.Controls.ILabel
+    Friend WithEvents UltraLabel7 As Ixleza.Controls.ILabel
+    Friend WithEvents IxlezaCaption1 As Core.IxlezaCaption
+    Friend WithEvents UltraLabel8 As Ixleza.Controls.ILabel
+    Friend WithEvents UltraLabel9 As Ixleza.Controls.ILabel
+    Friend WithEvents txtCisloDodavatele As Ixleza.Controls.ITextEditor
+    Friend WithEvents chkKartaProduktu As Ixleza.Controls.IStandardCheckBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents UltraLabel10 As Ixleza.Controls.ILabel
+    Friend WithEvents BtnOK As Ixleza.Controls.IStandardButton
+    Friend WithEvents BtnStorno As Ixleza.Controls.IStandardButton
+    Friend WithEvents cboDodavatel As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents UltraLabel11 As Ixleza.Controls.ILabel
+    Friend WithEvents txtNazevDodavatele As Ixleza.Controls.ITextEditor
+    Friend WithEvents UltraLabel12 As Ixleza.Controls.ILabel
+    Friend WithEvents nmNakupniCena As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel13 As Ixleza.Controls.ILabel
+    Friend WithEvents txtZnackaDodavatele As Ixleza.Controls.ITextEditor
+    Friend WithEvents lblMena As Ixleza.Controls.ILabel
+    Friend WithEvents lblMena2 As Ixleza.Controls.ILabel
+    Friend WithEvents nmCenaPevna As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents nmKurz As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel15 As Ixleza.Controls.ILabel
+    Friend WithEvents chkVypocetCen As Ixleza.Controls.IStandardCheckBox
+    Friend WithEvents btnGetNazev As Ixleza.Controls.IStandardButton
+    Friend WithEvents chkOpen As Ixleza.Controls.IStandardCheckBox
+    Friend WithEvents chkVypocetCenSkupiny As Ixleza.Controls.IStandardCheckBox
+    Friend WithEvents lblMenaHlavni1 As Ixleza.Controls.ILabel
+    Friend WithEvents nmNakupniCenaSkupiny As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel18 As Ixleza.Controls.ILabel
+    Friend WithEvents nmMOCSkupiny As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel19 As Ixleza.Controls.ILabel
+    Friend WithEvents lblMenaHlavni2 As Ixleza.Controls.ILabel
+    Friend WithEvents UltraLabel14 As Ixleza.Controls.ILabel
+    Friend WithEvents lblInfo As Ixleza.Controls.ILabel
+    Friend WithEvents nmMarzeSkupiny As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel16 As Ixleza.Controls.ILabel
+    Friend WithEvents UltraLabel17 As Ixleza.Controls.ILabel
+    Friend WithEvents UltraLabel20 As Ixleza.Controls.ILabel
+    Friend WithEvents nmMin As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel21 As Ixleza.Controls.ILabel
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class NastaveniUkoluRK
+    Inherits Ixleza.Controls.IForm
+
+    Friend WithEvents NM_Oprava_OdeslaniOpravy As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents NM_Vymena_Odeslani As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents NM_Vraceni_Odeslani As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents NM_Rozhodnuti As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents NM_Posouzeni As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents CLR_Prijeti_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Prijeti_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents NM_Prijeti As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents CLR_Vraceni_Odeslani_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Vraceni_Odeslani_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CBO_Vraceni_Odeslani As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CLR_Rozhodnuti_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Posouzeni_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Rozhodnuti_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Posouzeni_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CBO_Rozhodnuti As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Posouzeni As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Dobropis_Vystaveni As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Dobropis_Odeslani As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CLR_Dobropis_Vystaveni_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Odeslani_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Odeslani_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Vystaveni_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CBO_Prijeti As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Dobropis_Prijeti As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Dobropis_Proplaceni As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CLR_Dobropis_Prijeti_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Proplaceni_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Proplaceni_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Prijeti_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Oprava_OdeslaniZpet_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Oprava_PrijetiOpravy_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Oprava_OdeslaniOpravy_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Oprava_OdeslaniZpet_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Oprava_PrijetiOpravy_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Oprava_OdeslaniOpravy_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CBO_Oprava_OdeslaniZpet As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Oprava_PrijetiOpravy As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Oprava_OdeslaniOpravy As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CLR_Vymena_Odeslani_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Vymena_Odeslani_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents UltraToolbarsManager1 As Ixleza.Controls.IToolbar
+    Friend WithEvents NastaveniUkoluRK_Fill_Panel As System.Windows.Forms.Panel
+    Friend WithEvents _NastaveniUkoluRK_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _NastaveniUkoluRK_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _NastaveniUkoluRK_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _NastaveniUkoluRK_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents CBO_Vymena_Odeslani As Infragistics.Win.UltraWinEditors.UltraComboEditor
+End Class

@@ -1,0 +1,1165 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class NastaveniUkoluZL
+    Inherits Ixleza.Controls.IForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance4 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance5 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance6 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance7 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance8 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance9 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance10 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance11 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance12 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance13 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance14 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance15 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance16 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance17 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance18 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance19 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance20 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance21 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance22 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance23 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(NastaveniUkoluZL))
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.NM_Dobropis_Proplaceni = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
+        Me.NM_Dobropis_Prijeti = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
+        Me.NM_Dobropis_Odeslani = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
+        Me.Label10 = New Ixleza.Controls.ILabel()
+        Me.Label9 = New Ixleza.Controls.ILabel()
+        Me.Label8 = New Ixleza.Controls.ILabel()
+        Me.CLR_Dobropis_Proplaceni_2 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Dobropis_Prijeti_2 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Dobropis_Odeslani_2 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Dobropis_Vystaveni_2 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Dobropis_Proplaceni_1 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Dobropis_Prijeti_1 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Dobropis_Odeslani_1 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Dobropis_Vystaveni_1 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.Label7 = New Ixleza.Controls.ILabel()
+        Me.CBO_Dobropis_Proplaceni = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.CBO_Dobropis_Prijeti = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.CBO_Dobropis_Odeslani = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.Label6 = New Ixleza.Controls.ILabel()
+        Me.Label5 = New Ixleza.Controls.ILabel()
+        Me.Label4 = New Ixleza.Controls.ILabel()
+        Me.Label1 = New Ixleza.Controls.ILabel()
+        Me.CBO_Dobropis_Vystaveni = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.NM_Dobropis_Vystaveni = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
+        Me.UltraColorPicker1 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.UltraColorPicker2 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.Label2 = New Ixleza.Controls.ILabel()
+        Me.UltraComboEditor1 = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.Label3 = New Ixleza.Controls.ILabel()
+        Me.UltraNumericEditor1 = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
+        Me.UltraColorPicker3 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.UltraColorPicker4 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.Label22 = New Ixleza.Controls.ILabel()
+        Me.Label23 = New Ixleza.Controls.ILabel()
+        Me.Label25 = New Ixleza.Controls.ILabel()
+        Me.CLR_Vraceni_Odeslani_2 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Vraceni_Odeslani_1 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.Label26 = New Ixleza.Controls.ILabel()
+        Me.Label27 = New Ixleza.Controls.ILabel()
+        Me.CBO_Vraceni_Odeslani = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.NM_Vraceni_Odeslani = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.NM_Rozhodnuti = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
+        Me.NM_Posouzeni = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
+        Me.Label28 = New Ixleza.Controls.ILabel()
+        Me.Label29 = New Ixleza.Controls.ILabel()
+        Me.Label30 = New Ixleza.Controls.ILabel()
+        Me.CLR_Rozhodnuti_2 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Posouzeni_2 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Prijeti_2 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Rozhodnuti_1 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Posouzeni_1 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.CLR_Prijeti_1 = New Infragistics.Win.UltraWinEditors.UltraColorPicker()
+        Me.Label31 = New Ixleza.Controls.ILabel()
+        Me.CBO_Rozhodnuti = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.CBO_Posouzeni = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.Label32 = New Ixleza.Controls.ILabel()
+        Me.Label33 = New Ixleza.Controls.ILabel()
+        Me.Label34 = New Ixleza.Controls.ILabel()
+        Me.CBO_Prijeti = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.NM_Prijeti = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
+        Me.BtnStorno = New Ixleza.Controls.IStandardButton()
+        Me.BtnOK = New Ixleza.Controls.IStandardButton()
+        Me.UltraToolbarsManager1 = New Ixleza.Controls.IToolbar()
+        Me.NastaveniUkoluZL_Fill_Panel = New System.Windows.Forms.Panel()
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Left = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Right = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Top = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Bottom = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.NM_Dobropis_Proplaceni, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NM_Dobropis_Prijeti, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NM_Dobropis_Odeslani, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Dobropis_Proplaceni_2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Dobropis_Prijeti_2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Dobropis_Odeslani_2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Dobropis_Vystaveni_2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Dobropis_Proplaceni_1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Dobropis_Prijeti_1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Dobropis_Odeslani_1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Dobropis_Vystaveni_1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CBO_Dobropis_Proplaceni, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CBO_Dobropis_Prijeti, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CBO_Dobropis_Odeslani, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CBO_Dobropis_Vystaveni, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NM_Dobropis_Vystaveni, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.UltraColorPicker1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.UltraColorPicker2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.UltraComboEditor1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.UltraNumericEditor1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.UltraColorPicker3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.UltraColorPicker4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox4.SuspendLayout()
+        CType(Me.CLR_Vraceni_Odeslani_2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Vraceni_Odeslani_1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CBO_Vraceni_Odeslani, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NM_Vraceni_Odeslani, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox3.SuspendLayout()
+        CType(Me.NM_Rozhodnuti, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NM_Posouzeni, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Rozhodnuti_2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Posouzeni_2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Prijeti_2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Rozhodnuti_1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Posouzeni_1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CLR_Prijeti_1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CBO_Rozhodnuti, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CBO_Posouzeni, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CBO_Prijeti, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NM_Prijeti, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.UltraToolbarsManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.NastaveniUkoluZL_Fill_Panel.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.NM_Dobropis_Proplaceni)
+        Me.GroupBox1.Controls.Add(Me.NM_Dobropis_Prijeti)
+        Me.GroupBox1.Controls.Add(Me.NM_Dobropis_Odeslani)
+        Me.GroupBox1.Controls.Add(Me.Label10)
+        Me.GroupBox1.Controls.Add(Me.Label9)
+        Me.GroupBox1.Controls.Add(Me.Label8)
+        Me.GroupBox1.Controls.Add(Me.CLR_Dobropis_Proplaceni_2)
+        Me.GroupBox1.Controls.Add(Me.CLR_Dobropis_Prijeti_2)
+        Me.GroupBox1.Controls.Add(Me.CLR_Dobropis_Odeslani_2)
+        Me.GroupBox1.Controls.Add(Me.CLR_Dobropis_Vystaveni_2)
+        Me.GroupBox1.Controls.Add(Me.CLR_Dobropis_Proplaceni_1)
+        Me.GroupBox1.Controls.Add(Me.CLR_Dobropis_Prijeti_1)
+        Me.GroupBox1.Controls.Add(Me.CLR_Dobropis_Odeslani_1)
+        Me.GroupBox1.Controls.Add(Me.CLR_Dobropis_Vystaveni_1)
+        Me.GroupBox1.Controls.Add(Me.Label7)
+        Me.GroupBox1.Controls.Add(Me.CBO_Dobropis_Proplaceni)
+        Me.GroupBox1.Controls.Add(Me.CBO_Dobropis_Prijeti)
+        Me.GroupBox1.Controls.Add(Me.CBO_Dobropis_Odeslani)
+        Me.GroupBox1.Controls.Add(Me.Label6)
+        Me.GroupBox1.Controls.Add(Me.Label5)
+        Me.GroupBox1.Controls.Add(Me.Label4)
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.CBO_Dobropis_Vystaveni)
+        Me.GroupBox1.Controls.Add(Me.NM_Dobropis_Vystaveni)
+        Me.GroupBox1.Controls.Add(Me.UltraColorPicker1)
+        Me.GroupBox1.Controls.Add(Me.UltraColorPicker2)
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Controls.Add(Me.UltraComboEditor1)
+        Me.GroupBox1.Controls.Add(Me.Label3)
+        Me.GroupBox1.Controls.Add(Me.UltraNumericEditor1)
+        Me.GroupBox1.Controls.Add(Me.UltraColorPicker3)
+        Me.GroupBox1.Controls.Add(Me.UltraColorPicker4)
+        Me.GroupBox1.Location = New System.Drawing.Point(6, 120)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(706, 140)
+        Me.GroupBox1.TabIndex = 5
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Tag = "<LS:388#>"
+        Me.GroupBox1.Text = "Řešení zpětného listu dobropisem "
+        '
+        'NM_Dobropis_Proplaceni
+        '
+        Me.NM_Dobropis_Proplaceni.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.NM_Dobropis_Proplaceni.FormatString = "#"
+        Me.NM_Dobropis_Proplaceni.Location = New System.Drawing.Point(622, 112)
+        Me.NM_Dobropis_Proplaceni.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Dobropis_Proplaceni.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Dobropis_Proplaceni.MaskInput = "nn"
+        Me.NM_Dobropis_Proplaceni.MaxValue = 365
+        Me.NM_Dobropis_Proplaceni.MinValue = 0
+        Me.NM_Dobropis_Proplaceni.Name = "NM_Dobropis_Proplaceni"
+        Me.NM_Dobropis_Proplaceni.NullText = "0"
+        Me.NM_Dobropis_Proplaceni.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.NM_Dobropis_Proplaceni.Size = New System.Drawing.Size(78, 19)
+        Me.NM_Dobropis_Proplaceni.SpinButtonDisplayStyle = Infragistics.Win.ButtonDisplayStyle.Always
+        Me.NM_Dobropis_Proplaceni.TabIndex = 313
+        Me.NM_Dobropis_Proplaceni.Value = 1
+        '
+        'NM_Dobropis_Prijeti
+        '
+        Me.NM_Dobropis_Prijeti.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.NM_Dobropis_Prijeti.FormatString = "#"
+        Me.NM_Dobropis_Prijeti.Location = New System.Drawing.Point(622, 88)
+        Me.NM_Dobropis_Prijeti.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Dobropis_Prijeti.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Dobropis_Prijeti.MaskInput = "nn"
+        Me.NM_Dobropis_Prijeti.MaxValue = 365
+        Me.NM_Dobropis_Prijeti.MinValue = 0
+        Me.NM_Dobropis_Prijeti.Name = "NM_Dobropis_Prijeti"
+        Me.NM_Dobropis_Prijeti.NullText = "0"
+        Me.NM_Dobropis_Prijeti.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.NM_Dobropis_Prijeti.Size = New System.Drawing.Size(78, 19)
+        Me.NM_Dobropis_Prijeti.SpinButtonDisplayStyle = Infragistics.Win.ButtonDisplayStyle.Always
+        Me.NM_Dobropis_Prijeti.TabIndex = 312
+        Me.NM_Dobropis_Prijeti.Value = 1
+        '
+        'NM_Dobropis_Odeslani
+        '
+        Me.NM_Dobropis_Odeslani.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.NM_Dobropis_Odeslani.FormatString = "#"
+        Me.NM_Dobropis_Odeslani.Location = New System.Drawing.Point(622, 64)
+        Me.NM_Dobropis_Odeslani.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Dobropis_Odeslani.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Dobropis_Odeslani.MaskInput = "nn"
+        Me.NM_Dobropis_Odeslani.MaxValue = 365
+        Me.NM_Dobropis_Odeslani.MinValue = 0
+        Me.NM_Dobropis_Odeslani.Name = "NM_Dobropis_Odeslani"
+        Me.NM_Dobropis_Odeslani.NullText = "0"
+        Me.NM_Dobropis_Odeslani.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.NM_Dobropis_Odeslani.Size = New System.Drawing.Size(78, 19)
+        Me.NM_Dobropis_Odeslani.SpinButtonDisplayStyle = Infragistics.Win.ButtonDisplayStyle.Always
+        Me.NM_Dobropis_Odeslani.TabIndex = 311
+        Me.NM_Dobropis_Odeslani.Value = 1
+        '
+        'Label10
+        '
+        Appearance1.TextHAlignAsString = "Left"
+        Me.Label10.Appearance = Appearance1
+        Me.Label10.Location = New System.Drawing.Point(622, 22)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(78, 16)
+        Me.Label10.TabIndex = 310
+        Me.Label10.Tag = "<LS:405#>"
+        Me.Label10.Text = "Limit (dny)"
+        '
+        'Label9
+        '
+        Appearance2.TextHAlignAsString = "Left"
+        Me.Label9.Appearance = Appearance2
+        Me.Label9.Location = New System.Drawing.Point(500, 22)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(120, 16)
+        Me.Label9.TabIndex = 309
+        Me.Label9.Tag = "<LS:402#>"
+        Me.Label9.Text = "Barva textu v řádku :"
+        '
+        'Label8
+        '
+        Appearance3.TextHAlignAsString = "Left"
+        Me.Label8.Appearance = Appearance3
+        Me.Label8.Location = New System.Drawing.Point(378, 22)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(120, 16)
+        Me.Label8.TabIndex = 308
+        Me.Label8.Tag = "<LS:399#>"
+        Me.Label8.Text = "Pozadí řádku"
+        '
+        'CLR_Dobropis_Proplaceni_2
+        '
+        Me.CLR_Dobropis_Proplaceni_2.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Dobropis_Proplaceni_2.Location = New System.Drawing.Point(500, 112)
+        Me.CLR_Dobropis_Proplaceni_2.Name = "CLR_Dobropis_Proplaceni_2"
+        Me.CLR_Dobropis_Proplaceni_2.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Dobropis_Proplaceni_2.TabIndex = 307
+        Me.CLR_Dobropis_Proplaceni_2.Text = "Control"
+        '
+        'CLR_Dobropis_Prijeti_2
+        '
+        Me.CLR_Dobropis_Prijeti_2.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Dobropis_Prijeti_2.Location = New System.Drawing.Point(500, 88)
+        Me.CLR_Dobropis_Prijeti_2.Name = "CLR_Dobropis_Prijeti_2"
+        Me.CLR_Dobropis_Prijeti_2.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Dobropis_Prijeti_2.TabIndex = 306
+        Me.CLR_Dobropis_Prijeti_2.Text = "Control"
+        '
+        'CLR_Dobropis_Odeslani_2
+        '
+        Me.CLR_Dobropis_Odeslani_2.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Dobropis_Odeslani_2.Location = New System.Drawing.Point(500, 64)
+        Me.CLR_Dobropis_Odeslani_2.Name = "CLR_Dobropis_Odeslani_2"
+        Me.CLR_Dobropis_Odeslani_2.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Dobropis_Odeslani_2.TabIndex = 305
+        Me.CLR_Dobropis_Odeslani_2.Text = "Control"
+        '
+        'CLR_Dobropis_Vystaveni_2
+        '
+        Me.CLR_Dobropis_Vystaveni_2.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Dobropis_Vystaveni_2.Location = New System.Drawing.Point(500, 40)
+        Me.CLR_Dobropis_Vystaveni_2.Name = "CLR_Dobropis_Vystaveni_2"
+        Me.CLR_Dobropis_Vystaveni_2.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Dobropis_Vystaveni_2.TabIndex = 304
+        Me.CLR_Dobropis_Vystaveni_2.Text = "Control"
+        '
+        'CLR_Dobropis_Proplaceni_1
+        '
+        Me.CLR_Dobropis_Proplaceni_1.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Dobropis_Proplaceni_1.Location = New System.Drawing.Point(378, 112)
+        Me.CLR_Dobropis_Proplaceni_1.Name = "CLR_Dobropis_Proplaceni_1"
+        Me.CLR_Dobropis_Proplaceni_1.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Dobropis_Proplaceni_1.TabIndex = 303
+        Me.CLR_Dobropis_Proplaceni_1.Text = "Control"
+        '
+        'CLR_Dobropis_Prijeti_1
+        '
+        Me.CLR_Dobropis_Prijeti_1.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Dobropis_Prijeti_1.Location = New System.Drawing.Point(378, 88)
+        Me.CLR_Dobropis_Prijeti_1.Name = "CLR_Dobropis_Prijeti_1"
+        Me.CLR_Dobropis_Prijeti_1.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Dobropis_Prijeti_1.TabIndex = 302
+        Me.CLR_Dobropis_Prijeti_1.Text = "Control"
+        '
+        'CLR_Dobropis_Odeslani_1
+        '
+        Me.CLR_Dobropis_Odeslani_1.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Dobropis_Odeslani_1.Location = New System.Drawing.Point(378, 64)
+        Me.CLR_Dobropis_Odeslani_1.Name = "CLR_Dobropis_Odeslani_1"
+        Me.CLR_Dobropis_Odeslani_1.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Dobropis_Odeslani_1.TabIndex = 301
+        Me.CLR_Dobropis_Odeslani_1.Text = "Control"
+        '
+        'CLR_Dobropis_Vystaveni_1
+        '
+        Me.CLR_Dobropis_Vystaveni_1.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Dobropis_Vystaveni_1.Location = New System.Drawing.Point(358, 42)
+        Me.CLR_Dobropis_Vystaveni_1.Name = "CLR_Dobropis_Vystaveni_1"
+        Me.CLR_Dobropis_Vystaveni_1.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Dobropis_Vystaveni_1.TabIndex = 300
+        Me.CLR_Dobropis_Vystaveni_1.Text = "Control"
+        '
+        'Label7
+        '
+        Appearance4.TextHAlignAsString = "Left"
+        Me.Label7.Appearance = Appearance4
+        Me.Label7.Location = New System.Drawing.Point(188, 22)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(188, 16)
+        Me.Label7.TabIndex = 299
+        Me.Label7.Tag = "<LS:396#>"
+        Me.Label7.Text = "Přidělený uživatel"
+        '
+        'CBO_Dobropis_Proplaceni
+        '
+        Me.CBO_Dobropis_Proplaceni.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CBO_Dobropis_Proplaceni.DropDownStyle = Infragistics.Win.DropDownStyle.DropDownList
+        Me.CBO_Dobropis_Proplaceni.Location = New System.Drawing.Point(188, 112)
+        Me.CBO_Dobropis_Proplaceni.MaxDropDownItems = 15
+        Me.CBO_Dobropis_Proplaceni.Name = "CBO_Dobropis_Proplaceni"
+        Me.CBO_Dobropis_Proplaceni.Size = New System.Drawing.Size(188, 19)
+        Me.CBO_Dobropis_Proplaceni.TabIndex = 298
+        Me.CBO_Dobropis_Proplaceni.UseOsThemes = Infragistics.Win.DefaultableBoolean.[False]
+        '
+        'CBO_Dobropis_Prijeti
+        '
+        Me.CBO_Dobropis_Prijeti.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CBO_Dobropis_Prijeti.DropDownStyle = Infragistics.Win.DropDownStyle.DropDownList
+        Me.CBO_Dobropis_Prijeti.Location = New System.Drawing.Point(188, 88)
+        Me.CBO_Dobropis_Prijeti.MaxDropDownItems = 15
+        Me.CBO_Dobropis_Prijeti.Name = "CBO_Dobropis_Prijeti"
+        Me.CBO_Dobropis_Prijeti.Size = New System.Drawing.Size(188, 19)
+        Me.CBO_Dobropis_Prijeti.TabIndex = 297
+        Me.CBO_Dobropis_Prijeti.UseOsThemes = Infragistics.Win.DefaultableBoolean.[False]
+        '
+        'CBO_Dobropis_Odeslani
+        '
+        Me.CBO_Dobropis_Odeslani.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CBO_Dobropis_Odeslani.DropDownStyle = Infragistics.Win.DropDownStyle.DropDownList
+        Me.CBO_Dobropis_Odeslani.Location = New System.Drawing.Point(188, 64)
+        Me.CBO_Dobropis_Odeslani.MaxDropDownItems = 15
+        Me.CBO_Dobropis_Odeslani.Name = "CBO_Dobropis_Odeslani"
+        Me.CBO_Dobropis_Odeslani.Size = New System.Drawing.Size(188, 19)
+        Me.CBO_Dobropis_Odeslani.TabIndex = 296
+        Me.CBO_Dobropis_Odeslani.UseOsThemes = Infragistics.Win.DefaultableBoolean.[False]
+        '
+        'Label6
+        '
+        Appearance5.TextHAlignAsString = "Right"
+        Me.Label6.Appearance = Appearance5
+        Me.Label6.Location = New System.Drawing.Point(6, 112)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(180, 22)
+        Me.Label6.TabIndex = 295
+        Me.Label6.Tag = "<LS:392#>"
+        Me.Label6.Text = "Proplacení dobropisu : "
+        '
+        'Label5
+        '
+        Appearance6.TextHAlignAsString = "Right"
+        Me.Label5.Appearance = Appearance6
+        Me.Label5.Location = New System.Drawing.Point(6, 88)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(180, 22)
+        Me.Label5.TabIndex = 294
+        Me.Label5.Tag = "<LS:391#>"
+        Me.Label5.Text = "Přijetí potvrz. dobropisu : "
+        '
+        'Label4
+        '
+        Appearance7.TextHAlignAsString = "Right"
+        Me.Label4.Appearance = Appearance7
+        Me.Label4.Location = New System.Drawing.Point(6, 64)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(180, 22)
+        Me.Label4.TabIndex = 293
+        Me.Label4.Tag = "<LS:390#>"
+        Me.Label4.Text = "Odeslání dobropisu : "
+        '
+        'Label1
+        '
+        Appearance8.TextHAlignAsString = "Right"
+        Me.Label1.Appearance = Appearance8
+        Me.Label1.Location = New System.Drawing.Point(6, 40)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(180, 22)
+        Me.Label1.TabIndex = 292
+        Me.Label1.Tag = "<LS:389#>"
+        Me.Label1.Text = "Vystavení dobropisu : "
+        '
+        'CBO_Dobropis_Vystaveni
+        '
+        Me.CBO_Dobropis_Vystaveni.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CBO_Dobropis_Vystaveni.DropDownStyle = Infragistics.Win.DropDownStyle.DropDownList
+        Me.CBO_Dobropis_Vystaveni.Location = New System.Drawing.Point(162, 40)
+        Me.CBO_Dobropis_Vystaveni.MaxDropDownItems = 15
+        Me.CBO_Dobropis_Vystaveni.Name = "CBO_Dobropis_Vystaveni"
+        Me.CBO_Dobropis_Vystaveni.Size = New System.Drawing.Size(188, 19)
+        Me.CBO_Dobropis_Vystaveni.TabIndex = 291
+        Me.CBO_Dobropis_Vystaveni.UseOsThemes = Infragistics.Win.DefaultableBoolean.[False]
+        '
+        'NM_Dobropis_Vystaveni
+        '
+        Me.NM_Dobropis_Vystaveni.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.NM_Dobropis_Vystaveni.FormatString = "#"
+        Me.NM_Dobropis_Vystaveni.Location = New System.Drawing.Point(622, 40)
+        Me.NM_Dobropis_Vystaveni.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Dobropis_Vystaveni.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Dobropis_Vystaveni.MaskInput = "nn"
+        Me.NM_Dobropis_Vystaveni.MaxValue = 365
+        Me.NM_Dobropis_Vystaveni.MinValue = 0
+        Me.NM_Dobropis_Vystaveni.Name = "NM_Dobropis_Vystaveni"
+        Me.NM_Dobropis_Vystaveni.NullText = "0"
+        Me.NM_Dobropis_Vystaveni.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.NM_Dobropis_Vystaveni.Size = New System.Drawing.Size(78, 19)
+        Me.NM_Dobropis_Vystaveni.SpinButtonDisplayStyle = Infragistics.Win.ButtonDisplayStyle.Always
+        Me.NM_Dobropis_Vystaveni.TabIndex = 9
+        Me.NM_Dobropis_Vystaveni.Value = 1
+        '
+        'UltraColorPicker1
+        '
+        Me.UltraColorPicker1.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.UltraColorPicker1.Location = New System.Drawing.Point(512, 40)
+        Me.UltraColorPicker1.Name = "UltraColorPicker1"
+        Me.UltraColorPicker1.Size = New System.Drawing.Size(120, 19)
+        Me.UltraColorPicker1.TabIndex = 304
+        Me.UltraColorPicker1.Text = "Control"
+        '
+        'UltraColorPicker2
+        '
+        Me.UltraColorPicker2.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.UltraColorPicker2.Location = New System.Drawing.Point(370, 42)
+        Me.UltraColorPicker2.Name = "UltraColorPicker2"
+        Me.UltraColorPicker2.Size = New System.Drawing.Size(120, 19)
+        Me.UltraColorPicker2.TabIndex = 300
+        Me.UltraColorPicker2.Text = "Control"
+        '
+        'Label2
+        '
+        Appearance9.TextHAlignAsString = "Left"
+        Me.Label2.Appearance = Appearance9
+        Me.Label2.Location = New System.Drawing.Point(496, 22)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(120, 16)
+        Me.Label2.TabIndex = 309
+        Me.Label2.Text = "Barva textu v řádku :"
+        '
+        'UltraComboEditor1
+        '
+        Me.UltraComboEditor1.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.UltraComboEditor1.DropDownStyle = Infragistics.Win.DropDownStyle.DropDownList
+        Me.UltraComboEditor1.Location = New System.Drawing.Point(184, 64)
+        Me.UltraComboEditor1.MaxDropDownItems = 15
+        Me.UltraComboEditor1.Name = "UltraComboEditor1"
+        Me.UltraComboEditor1.Size = New System.Drawing.Size(188, 19)
+        Me.UltraComboEditor1.TabIndex = 296
+        Me.UltraComboEditor1.UseOsThemes = Infragistics.Win.DefaultableBoolean.[False]
+        '
+        'Label3
+        '
+        Appearance10.TextHAlignAsString = "Left"
+        Me.Label3.Appearance = Appearance10
+        Me.Label3.Location = New System.Drawing.Point(618, 22)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(78, 16)
+        Me.Label3.TabIndex = 310
+        Me.Label3.Text = "Limit (dny)"
+        '
+        'UltraNumericEditor1
+        '
+        Me.UltraNumericEditor1.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.UltraNumericEditor1.FormatString = "#"
+        Me.UltraNumericEditor1.Location = New System.Drawing.Point(618, 64)
+        Me.UltraNumericEditor1.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.UltraNumericEditor1.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.UltraNumericEditor1.MaskInput = "nn"
+        Me.UltraNumericEditor1.MaxValue = 365
+        Me.UltraNumericEditor1.MinValue = 0
+        Me.UltraNumericEditor1.Name = "UltraNumericEditor1"
+        Me.UltraNumericEditor1.NullText = "0"
+        Me.UltraNumericEditor1.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.UltraNumericEditor1.Size = New System.Drawing.Size(78, 19)
+        Me.UltraNumericEditor1.SpinButtonDisplayStyle = Infragistics.Win.ButtonDisplayStyle.Always
+        Me.UltraNumericEditor1.TabIndex = 311
+        Me.UltraNumericEditor1.Value = 1
+        '
+        'UltraColorPicker3
+        '
+        Me.UltraColorPicker3.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.UltraColorPicker3.Location = New System.Drawing.Point(374, 64)
+        Me.UltraColorPicker3.Name = "UltraColorPicker3"
+        Me.UltraColorPicker3.Size = New System.Drawing.Size(120, 19)
+        Me.UltraColorPicker3.TabIndex = 301
+        Me.UltraColorPicker3.Text = "Control"
+        '
+        'UltraColorPicker4
+        '
+        Me.UltraColorPicker4.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.UltraColorPicker4.Location = New System.Drawing.Point(496, 64)
+        Me.UltraColorPicker4.Name = "UltraColorPicker4"
+        Me.UltraColorPicker4.Size = New System.Drawing.Size(120, 19)
+        Me.UltraColorPicker4.TabIndex = 305
+        Me.UltraColorPicker4.Text = "Control"
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.Label22)
+        Me.GroupBox4.Controls.Add(Me.Label23)
+        Me.GroupBox4.Controls.Add(Me.Label25)
+        Me.GroupBox4.Controls.Add(Me.CLR_Vraceni_Odeslani_2)
+        Me.GroupBox4.Controls.Add(Me.CLR_Vraceni_Odeslani_1)
+        Me.GroupBox4.Controls.Add(Me.Label26)
+        Me.GroupBox4.Controls.Add(Me.Label27)
+        Me.GroupBox4.Controls.Add(Me.CBO_Vraceni_Odeslani)
+        Me.GroupBox4.Controls.Add(Me.NM_Vraceni_Odeslani)
+        Me.GroupBox4.Location = New System.Drawing.Point(6, 262)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(706, 68)
+        Me.GroupBox4.TabIndex = 11
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Tag = "<LS:393#>"
+        Me.GroupBox4.Text = "Zaslání zboží zpět - neuznaný zpětný list"
+        '
+        'Label22
+        '
+        Appearance11.TextHAlignAsString = "Left"
+        Me.Label22.Appearance = Appearance11
+        Me.Label22.Location = New System.Drawing.Point(622, 22)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(78, 16)
+        Me.Label22.TabIndex = 310
+        Me.Label22.Tag = "<LS:406#>"
+        Me.Label22.Text = "Limit (dny)"
+        '
+        'Label23
+        '
+        Appearance12.TextHAlignAsString = "Left"
+        Me.Label23.Appearance = Appearance12
+        Me.Label23.Location = New System.Drawing.Point(500, 22)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(120, 16)
+        Me.Label23.TabIndex = 309
+        Me.Label23.Tag = "<LS:403#>"
+        Me.Label23.Text = "Barva textu v řádku :"
+        '
+        'Label25
+        '
+        Appearance13.TextHAlignAsString = "Left"
+        Me.Label25.Appearance = Appearance13
+        Me.Label25.Location = New System.Drawing.Point(378, 22)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(120, 16)
+        Me.Label25.TabIndex = 308
+        Me.Label25.Tag = "<LS:400#>"
+        Me.Label25.Text = "Pozadí řádku"
+        '
+        'CLR_Vraceni_Odeslani_2
+        '
+        Me.CLR_Vraceni_Odeslani_2.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Vraceni_Odeslani_2.Location = New System.Drawing.Point(500, 40)
+        Me.CLR_Vraceni_Odeslani_2.Name = "CLR_Vraceni_Odeslani_2"
+        Me.CLR_Vraceni_Odeslani_2.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Vraceni_Odeslani_2.TabIndex = 304
+        Me.CLR_Vraceni_Odeslani_2.Text = "Control"
+        '
+        'CLR_Vraceni_Odeslani_1
+        '
+        Me.CLR_Vraceni_Odeslani_1.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Vraceni_Odeslani_1.Location = New System.Drawing.Point(378, 40)
+        Me.CLR_Vraceni_Odeslani_1.Name = "CLR_Vraceni_Odeslani_1"
+        Me.CLR_Vraceni_Odeslani_1.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Vraceni_Odeslani_1.TabIndex = 300
+        Me.CLR_Vraceni_Odeslani_1.Text = "Control"
+        '
+        'Label26
+        '
+        Appearance14.TextHAlignAsString = "Left"
+        Me.Label26.Appearance = Appearance14
+        Me.Label26.Location = New System.Drawing.Point(188, 22)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(188, 16)
+        Me.Label26.TabIndex = 299
+        Me.Label26.Tag = "<LS:397#>"
+        Me.Label26.Text = "Přidělený uživatel"
+        '
+        'Label27
+        '
+        Appearance15.TextHAlignAsString = "Right"
+        Me.Label27.Appearance = Appearance15
+        Me.Label27.Location = New System.Drawing.Point(6, 40)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(180, 22)
+        Me.Label27.TabIndex = 292
+        Me.Label27.Tag = "<LS:394#>"
+        Me.Label27.Text = "Odeslání zboží zpět zákazníkovi : "
+        '
+        'CBO_Vraceni_Odeslani
+        '
+        Me.CBO_Vraceni_Odeslani.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CBO_Vraceni_Odeslani.DropDownStyle = Infragistics.Win.DropDownStyle.DropDownList
+        Me.CBO_Vraceni_Odeslani.Location = New System.Drawing.Point(188, 40)
+        Me.CBO_Vraceni_Odeslani.MaxDropDownItems = 15
+        Me.CBO_Vraceni_Odeslani.Name = "CBO_Vraceni_Odeslani"
+        Me.CBO_Vraceni_Odeslani.Size = New System.Drawing.Size(188, 19)
+        Me.CBO_Vraceni_Odeslani.TabIndex = 291
+        Me.CBO_Vraceni_Odeslani.UseOsThemes = Infragistics.Win.DefaultableBoolean.[False]
+        '
+        'NM_Vraceni_Odeslani
+        '
+        Me.NM_Vraceni_Odeslani.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.NM_Vraceni_Odeslani.FormatString = "#"
+        Me.NM_Vraceni_Odeslani.Location = New System.Drawing.Point(622, 40)
+        Me.NM_Vraceni_Odeslani.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Vraceni_Odeslani.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Vraceni_Odeslani.MaskInput = "nn"
+        Me.NM_Vraceni_Odeslani.MaxValue = 365
+        Me.NM_Vraceni_Odeslani.MinValue = 0
+        Me.NM_Vraceni_Odeslani.Name = "NM_Vraceni_Odeslani"
+        Me.NM_Vraceni_Odeslani.NullText = "0"
+        Me.NM_Vraceni_Odeslani.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.NM_Vraceni_Odeslani.Size = New System.Drawing.Size(78, 19)
+        Me.NM_Vraceni_Odeslani.SpinButtonDisplayStyle = Infragistics.Win.ButtonDisplayStyle.Always
+        Me.NM_Vraceni_Odeslani.TabIndex = 9
+        Me.NM_Vraceni_Odeslani.Value = 1
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.NM_Rozhodnuti)
+        Me.GroupBox3.Controls.Add(Me.NM_Posouzeni)
+        Me.GroupBox3.Controls.Add(Me.Label28)
+        Me.GroupBox3.Controls.Add(Me.Label29)
+        Me.GroupBox3.Controls.Add(Me.Label30)
+        Me.GroupBox3.Controls.Add(Me.CLR_Rozhodnuti_2)
+        Me.GroupBox3.Controls.Add(Me.CLR_Posouzeni_2)
+        Me.GroupBox3.Controls.Add(Me.CLR_Prijeti_2)
+        Me.GroupBox3.Controls.Add(Me.CLR_Rozhodnuti_1)
+        Me.GroupBox3.Controls.Add(Me.CLR_Posouzeni_1)
+        Me.GroupBox3.Controls.Add(Me.CLR_Prijeti_1)
+        Me.GroupBox3.Controls.Add(Me.Label31)
+        Me.GroupBox3.Controls.Add(Me.CBO_Rozhodnuti)
+        Me.GroupBox3.Controls.Add(Me.CBO_Posouzeni)
+        Me.GroupBox3.Controls.Add(Me.Label32)
+        Me.GroupBox3.Controls.Add(Me.Label33)
+        Me.GroupBox3.Controls.Add(Me.Label34)
+        Me.GroupBox3.Controls.Add(Me.CBO_Prijeti)
+        Me.GroupBox3.Controls.Add(Me.NM_Prijeti)
+        Me.GroupBox3.Location = New System.Drawing.Point(6, 4)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(706, 114)
+        Me.GroupBox3.TabIndex = 12
+        Me.GroupBox3.TabStop = False
+        '
+        'NM_Rozhodnuti
+        '
+        Me.NM_Rozhodnuti.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.NM_Rozhodnuti.FormatString = "#"
+        Me.NM_Rozhodnuti.Location = New System.Drawing.Point(622, 88)
+        Me.NM_Rozhodnuti.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Rozhodnuti.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Rozhodnuti.MaskInput = "nn"
+        Me.NM_Rozhodnuti.MaxValue = 365
+        Me.NM_Rozhodnuti.MinValue = 0
+        Me.NM_Rozhodnuti.Name = "NM_Rozhodnuti"
+        Me.NM_Rozhodnuti.NullText = "0"
+        Me.NM_Rozhodnuti.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.NM_Rozhodnuti.Size = New System.Drawing.Size(78, 19)
+        Me.NM_Rozhodnuti.SpinButtonDisplayStyle = Infragistics.Win.ButtonDisplayStyle.Always
+        Me.NM_Rozhodnuti.TabIndex = 312
+        Me.NM_Rozhodnuti.Value = 1
+        '
+        'NM_Posouzeni
+        '
+        Me.NM_Posouzeni.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.NM_Posouzeni.FormatString = "#"
+        Me.NM_Posouzeni.Location = New System.Drawing.Point(622, 64)
+        Me.NM_Posouzeni.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Posouzeni.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Posouzeni.MaskInput = "nn"
+        Me.NM_Posouzeni.MaxValue = 365
+        Me.NM_Posouzeni.MinValue = 0
+        Me.NM_Posouzeni.Name = "NM_Posouzeni"
+        Me.NM_Posouzeni.NullText = "0"
+        Me.NM_Posouzeni.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.NM_Posouzeni.Size = New System.Drawing.Size(78, 19)
+        Me.NM_Posouzeni.SpinButtonDisplayStyle = Infragistics.Win.ButtonDisplayStyle.Always
+        Me.NM_Posouzeni.TabIndex = 311
+        Me.NM_Posouzeni.Value = 1
+        '
+        'Label28
+        '
+        Appearance16.TextHAlignAsString = "Left"
+        Me.Label28.Appearance = Appearance16
+        Me.Label28.Location = New System.Drawing.Point(622, 22)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(78, 16)
+        Me.Label28.TabIndex = 310
+        Me.Label28.Tag = "<LS:404#>"
+        Me.Label28.Text = "Limit (dny)"
+        '
+        'Label29
+        '
+        Appearance17.TextHAlignAsString = "Left"
+        Me.Label29.Appearance = Appearance17
+        Me.Label29.Location = New System.Drawing.Point(500, 22)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(120, 16)
+        Me.Label29.TabIndex = 309
+        Me.Label29.Tag = "<LS:401#>"
+        Me.Label29.Text = "Barva textu v řádku :"
+        '
+        'Label30
+        '
+        Appearance18.TextHAlignAsString = "Left"
+        Me.Label30.Appearance = Appearance18
+        Me.Label30.Location = New System.Drawing.Point(378, 22)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(120, 16)
+        Me.Label30.TabIndex = 308
+        Me.Label30.Tag = "<LS:398#>"
+        Me.Label30.Text = "Pozadí řádku"
+        '
+        'CLR_Rozhodnuti_2
+        '
+        Me.CLR_Rozhodnuti_2.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Rozhodnuti_2.Location = New System.Drawing.Point(500, 88)
+        Me.CLR_Rozhodnuti_2.Name = "CLR_Rozhodnuti_2"
+        Me.CLR_Rozhodnuti_2.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Rozhodnuti_2.TabIndex = 306
+        Me.CLR_Rozhodnuti_2.Text = "Control"
+        '
+        'CLR_Posouzeni_2
+        '
+        Me.CLR_Posouzeni_2.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Posouzeni_2.Location = New System.Drawing.Point(500, 64)
+        Me.CLR_Posouzeni_2.Name = "CLR_Posouzeni_2"
+        Me.CLR_Posouzeni_2.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Posouzeni_2.TabIndex = 305
+        Me.CLR_Posouzeni_2.Text = "Control"
+        '
+        'CLR_Prijeti_2
+        '
+        Me.CLR_Prijeti_2.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Prijeti_2.Location = New System.Drawing.Point(500, 40)
+        Me.CLR_Prijeti_2.Name = "CLR_Prijeti_2"
+        Me.CLR_Prijeti_2.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Prijeti_2.TabIndex = 304
+        Me.CLR_Prijeti_2.Text = "Control"
+        '
+        'CLR_Rozhodnuti_1
+        '
+        Me.CLR_Rozhodnuti_1.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Rozhodnuti_1.Location = New System.Drawing.Point(378, 88)
+        Me.CLR_Rozhodnuti_1.Name = "CLR_Rozhodnuti_1"
+        Me.CLR_Rozhodnuti_1.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Rozhodnuti_1.TabIndex = 302
+        Me.CLR_Rozhodnuti_1.Text = "Control"
+        '
+        'CLR_Posouzeni_1
+        '
+        Me.CLR_Posouzeni_1.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Posouzeni_1.Location = New System.Drawing.Point(378, 64)
+        Me.CLR_Posouzeni_1.Name = "CLR_Posouzeni_1"
+        Me.CLR_Posouzeni_1.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Posouzeni_1.TabIndex = 301
+        Me.CLR_Posouzeni_1.Text = "Control"
+        '
+        'CLR_Prijeti_1
+        '
+        Me.CLR_Prijeti_1.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CLR_Prijeti_1.Location = New System.Drawing.Point(378, 40)
+        Me.CLR_Prijeti_1.Name = "CLR_Prijeti_1"
+        Me.CLR_Prijeti_1.Size = New System.Drawing.Size(120, 19)
+        Me.CLR_Prijeti_1.TabIndex = 300
+        Me.CLR_Prijeti_1.Text = "Control"
+        '
+        'Label31
+        '
+        Appearance19.TextHAlignAsString = "Left"
+        Me.Label31.Appearance = Appearance19
+        Me.Label31.Location = New System.Drawing.Point(188, 22)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(188, 16)
+        Me.Label31.TabIndex = 299
+        Me.Label31.Tag = "<LS:395#>"
+        Me.Label31.Text = "Přidělený uživatel"
+        '
+        'CBO_Rozhodnuti
+        '
+        Me.CBO_Rozhodnuti.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CBO_Rozhodnuti.DropDownStyle = Infragistics.Win.DropDownStyle.DropDownList
+        Me.CBO_Rozhodnuti.Location = New System.Drawing.Point(188, 88)
+        Me.CBO_Rozhodnuti.MaxDropDownItems = 15
+        Me.CBO_Rozhodnuti.Name = "CBO_Rozhodnuti"
+        Me.CBO_Rozhodnuti.Size = New System.Drawing.Size(188, 19)
+        Me.CBO_Rozhodnuti.TabIndex = 297
+        Me.CBO_Rozhodnuti.UseOsThemes = Infragistics.Win.DefaultableBoolean.[False]
+        '
+        'CBO_Posouzeni
+        '
+        Me.CBO_Posouzeni.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CBO_Posouzeni.DropDownStyle = Infragistics.Win.DropDownStyle.DropDownList
+        Me.CBO_Posouzeni.Location = New System.Drawing.Point(188, 64)
+        Me.CBO_Posouzeni.MaxDropDownItems = 15
+        Me.CBO_Posouzeni.Name = "CBO_Posouzeni"
+        Me.CBO_Posouzeni.Size = New System.Drawing.Size(188, 19)
+        Me.CBO_Posouzeni.TabIndex = 296
+        Me.CBO_Posouzeni.UseOsThemes = Infragistics.Win.DefaultableBoolean.[False]
+        '
+        'Label32
+        '
+        Appearance20.TextHAlignAsString = "Right"
+        Me.Label32.Appearance = Appearance20
+        Me.Label32.Location = New System.Drawing.Point(2, 88)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(184, 22)
+        Me.Label32.TabIndex = 294
+        Me.Label32.Tag = "<LS:387#>"
+        Me.Label32.Text = "Rozhodnutí o řešení zpětného listu : "
+        '
+        'Label33
+        '
+        Appearance21.TextHAlignAsString = "Right"
+        Me.Label33.Appearance = Appearance21
+        Me.Label33.Location = New System.Drawing.Point(4, 64)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(182, 22)
+        Me.Label33.TabIndex = 293
+        Me.Label33.Tag = "<LS:386#>"
+        Me.Label33.Text = "Posouzení zpětného listu : "
+        '
+        'Label34
+        '
+        Appearance22.TextHAlignAsString = "Right"
+        Me.Label34.Appearance = Appearance22
+        Me.Label34.Location = New System.Drawing.Point(4, 40)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(182, 22)
+        Me.Label34.TabIndex = 292
+        Me.Label34.Tag = "<LS:385#>"
+        Me.Label34.Text = "Přijetí zpětného listu :"
+        '
+        'CBO_Prijeti
+        '
+        Me.CBO_Prijeti.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.CBO_Prijeti.DropDownStyle = Infragistics.Win.DropDownStyle.DropDownList
+        Me.CBO_Prijeti.Location = New System.Drawing.Point(188, 40)
+        Me.CBO_Prijeti.MaxDropDownItems = 15
+        Me.CBO_Prijeti.Name = "CBO_Prijeti"
+        Me.CBO_Prijeti.Size = New System.Drawing.Size(188, 19)
+        Me.CBO_Prijeti.TabIndex = 291
+        Me.CBO_Prijeti.UseOsThemes = Infragistics.Win.DefaultableBoolean.[False]
+        '
+        'NM_Prijeti
+        '
+        Me.NM_Prijeti.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.NM_Prijeti.FormatString = "#"
+        Me.NM_Prijeti.Location = New System.Drawing.Point(622, 40)
+        Me.NM_Prijeti.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Prijeti.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
+        Me.NM_Prijeti.MaskInput = "nn"
+        Me.NM_Prijeti.MaxValue = 365
+        Me.NM_Prijeti.MinValue = 0
+        Me.NM_Prijeti.Name = "NM_Prijeti"
+        Me.NM_Prijeti.NullText = "0"
+        Me.NM_Prijeti.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.NM_Prijeti.Size = New System.Drawing.Size(78, 19)
+        Me.NM_Prijeti.SpinButtonDisplayStyle = Infragistics.Win.ButtonDisplayStyle.Always
+        Me.NM_Prijeti.TabIndex = 9
+        Me.NM_Prijeti.Value = 1
+        '
+        'BtnStorno
+        '
+        Me.BtnStorno.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BtnStorno.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.BtnStorno.Location = New System.Drawing.Point(624, 441)
+        Me.BtnStorno.Name = "BtnStorno"
+        Me.BtnStorno.ShowOutline = False
+        Me.BtnStorno.Size = New System.Drawing.Size(88, 28)
+        Me.BtnStorno.TabIndex = 320
+        Me.BtnStorno.Tag = "<LS:408#>"
+        Me.BtnStorno.Text = "Zavřít"
+        '
+        'BtnOK
+        '
+        Me.BtnOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Appearance23.Image = CType(resources.GetObject("Appearance1.Image"), Object)
+        Appearance23.ImageHAlign = Infragistics.Win.HAlign.Left
+        Me.BtnOK.Appearance = Appearance23
+        Me.BtnOK.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.BtnOK.Location = New System.Drawing.Point(532, 441)
+        Me.BtnOK.Name = "BtnOK"
+        Me.BtnOK.ShowOutline = False
+        Me.BtnOK.Size = New System.Drawing.Size(88, 28)
+        Me.BtnOK.TabIndex = 319
+        Me.BtnOK.Tag = "<LS:407#>"
+        Me.BtnOK.Text = "Uložit"
+        '
+        'UltraToolbarsManager1
+        '
+        Me.UltraToolbarsManager1.DesignerFlags = 1
+        Me.UltraToolbarsManager1.DockWithinContainer = Me
+        Me.UltraToolbarsManager1.DockWithinContainerBaseType = GetType(Ixleza.Controls.IForm)
+        Me.UltraToolbarsManager1.FormDisplayStyle = Infragistics.Win.UltraWinToolbars.FormDisplayStyle.StandardMdi
+        Me.UltraToolbarsManager1.ShowFullMenusDelay = 500
+        '
+        'NastaveniUkoluZL_Fill_Panel
+        '
+        Me.NastaveniUkoluZL_Fill_Panel.Controls.Add(Me.BtnStorno)
+        Me.NastaveniUkoluZL_Fill_Panel.Controls.Add(Me.BtnOK)
+        Me.NastaveniUkoluZL_Fill_Panel.Controls.Add(Me.GroupBox3)
+        Me.NastaveniUkoluZL_Fill_Panel.Controls.Add(Me.GroupBox4)
+        Me.NastaveniUkoluZL_Fill_Panel.Controls.Add(Me.GroupBox1)
+        Me.NastaveniUkoluZL_Fill_Panel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.NastaveniUkoluZL_Fill_Panel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.NastaveniUkoluZL_Fill_Panel.Location = New System.Drawing.Point(4, 24)
+        Me.NastaveniUkoluZL_Fill_Panel.Name = "NastaveniUkoluZL_Fill_Panel"
+        Me.NastaveniUkoluZL_Fill_Panel.Size = New System.Drawing.Size(718, 476)
+        Me.NastaveniUkoluZL_Fill_Panel.TabIndex = 0
+        '
+        '_NastaveniUkoluZL_Toolbars_Dock_Area_Left
+        '
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Left.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Left.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(219, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Left.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Left
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Left.ForeColor = System.Drawing.SystemColors.ControlText
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Left.InitialResizeAreaExtent = 4
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Left.Location = New System.Drawing.Point(0, 24)
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Left.Name = "_NastaveniUkoluZL_Toolbars_Dock_Area_Left"
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Left.Size = New System.Drawing.Size(4, 476)
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Left.ToolbarsManager = Me.UltraToolbarsManager1
+        '
+        '_NastaveniUkoluZL_Toolbars_Dock_Area_Right
+        '
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Right.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Right.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(219, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Right.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Right
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Right.ForeColor = System.Drawing.SystemColors.ControlText
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Right.InitialResizeAreaExtent = 4
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Right.Location = New System.Drawing.Point(722, 24)
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Right.Name = "_NastaveniUkoluZL_Toolbars_Dock_Area_Right"
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Right.Size = New System.Drawing.Size(4, 476)
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Right.ToolbarsManager = Me.UltraToolbarsManager1
+        '
+        '_NastaveniUkoluZL_Toolbars_Dock_Area_Top
+        '
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Top.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Top.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(219, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Top.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Top
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Top.ForeColor = System.Drawing.SystemColors.ControlText
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Top.Location = New System.Drawing.Point(0, 0)
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Top.Name = "_NastaveniUkoluZL_Toolbars_Dock_Area_Top"
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Top.Size = New System.Drawing.Size(726, 24)
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Top.ToolbarsManager = Me.UltraToolbarsManager1
+        '
+        '_NastaveniUkoluZL_Toolbars_Dock_Area_Bottom
+        '
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Bottom.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Bottom.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(219, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Bottom.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Bottom
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Bottom.ForeColor = System.Drawing.SystemColors.ControlText
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Bottom.InitialResizeAreaExtent = 4
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Bottom.Location = New System.Drawing.Point(0, 500)
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Bottom.Name = "_NastaveniUkoluZL_Toolbars_Dock_Area_Bottom"
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Bottom.Size = New System.Drawing.Size(726, 4)
+        Me._NastaveniUkoluZL_Toolbars_Dock_Area_Bottom.ToolbarsManager = Me.UltraToolbarsManager1
+        '
+        'NastaveniUkoluZL
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ClientSize = New System.Drawing.Size(726, 504)
+        Me.Controls.Add(Me.NastaveniUkoluZL_Fill_Panel)
+        Me.Controls.Add(Me._NastaveniUkoluZL_Toolbars_Dock_Area_Left)
+        Me.Controls.Add(Me._NastaveniUkoluZL_Toolbars_Dock_Area_Right)
+        Me.Controls.Add(Me._NastaveniUkoluZL_Toolbars_Dock_Area_Top)
+        Me.Controls.Add(Me._NastaveniUkoluZL_Toolbars_Dock_Area_Bottom)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.Name = "NastaveniUkoluZL"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Tag = "<LS:384#>"
+        Me.Text = "Natavení přidělování úkolů pro zpětné listy"
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.NM_Dobropis_Proplaceni, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NM_Dobropis_Prijeti, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NM_Dobropis_Odeslani, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Dobropis_Proplaceni_2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Dobropis_Prijeti_2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Dobropis_Odeslani_2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Dobropis_Vystaveni_2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Dobropis_Proplaceni_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Dobropis_Prijeti_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Dobropis_Odeslani_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Dobropis_Vystaveni_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CBO_Dobropis_Proplaceni, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CBO_Dobropis_Prijeti, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CBO_Dobropis_Odeslani, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CBO_Dobropis_Vystaveni, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NM_Dobropis_Vystaveni, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.UltraColorPicker1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.UltraColorPicker2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.UltraComboEditor1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.UltraNumericEditor1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.UltraColorPicker3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.UltraColorPicker4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.GroupBox4.PerformLayout()
+        CType(Me.CLR_Vraceni_Odeslani_2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Vraceni_Odeslani_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CBO_Vraceni_Odeslani, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NM_Vraceni_Odeslani, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        CType(Me.NM_Rozhodnuti, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NM_Posouzeni, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Rozhodnuti_2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Posouzeni_2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Prijeti_2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Rozhodnuti_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Posouzeni_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CLR_Prijeti_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CBO_Rozhodnuti, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CBO_Posouzeni, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CBO_Prijeti, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NM_Prijeti, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.UltraToolbarsManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.NastaveniUkoluZL_Fill_Panel.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As Ixleza.Controls.ILabel
+    Friend WithEvents Label4 As Ixleza.Controls.ILabel
+    Friend WithEvents Label5 As Ixleza.Controls.ILabel
+    Friend WithEvents Label6 As Ixleza.Controls.ILabel
+    Friend WithEvents Label7 As Ixleza.Controls.ILabel
+    Friend WithEvents Label8 As Ixleza.Controls.ILabel
+    Friend WithEvents Label9 As Ixleza.Controls.ILabel
+    Friend WithEvents Label10 As Ixleza.Controls.ILabel
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label22 As Ixleza.Controls.ILabel
+    Friend WithEvents Label23 As Ixleza.Controls.ILabel
+    Friend WithEvents Label25 As Ixleza.Controls.ILabel
+    Friend WithEvents Label26 As Ixleza.Controls.ILabel
+    Friend WithEvents Label27 As Ixleza.Controls.ILabel
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label28 As Ixleza.Controls.ILabel
+    Friend WithEvents Label29 As Ixleza.Controls.ILabel
+    Friend WithEvents Label30 As Ixleza.Controls.ILabel
+    Friend WithEvents Label31 As Ixleza.Controls.ILabel
+    Friend WithEvents Label32 As Ixleza.Controls.ILabel
+    Friend WithEvents Label33 As Ixleza.Controls.ILabel
+    Friend WithEvents Label34 As Ixleza.Controls.ILabel
+    Friend WithEvents BtnStorno As Ixleza.Controls.IStandardButton
+    Friend WithEvents BtnOK As Ixleza.Controls.IStandardButton
+    Friend WithEvents NM_Dobropis_Vystaveni As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents NM_Dobropis_Odeslani As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents NM_Dobropis_Proplaceni As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents NM_Dobropis_Prijeti As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents NM_Vraceni_Odeslani As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents NM_Rozhodnuti As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents NM_Posouzeni As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents CLR_Prijeti_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Prijeti_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents NM_Prijeti As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents CLR_Vraceni_Odeslani_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Vraceni_Odeslani_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CBO_Vraceni_Odeslani As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CLR_Rozhodnuti_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Posouzeni_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Rozhodnuti_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Posouzeni_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CBO_Rozhodnuti As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Posouzeni As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Dobropis_Vystaveni As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Dobropis_Odeslani As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CLR_Dobropis_Vystaveni_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Odeslani_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Odeslani_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Vystaveni_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CBO_Prijeti As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Dobropis_Prijeti As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CBO_Dobropis_Proplaceni As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CLR_Dobropis_Prijeti_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Proplaceni_1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Proplaceni_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents CLR_Dobropis_Prijeti_2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents UltraColorPicker1 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents UltraColorPicker2 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents Label2 As Ixleza.Controls.ILabel
+    Friend WithEvents UltraComboEditor1 As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents Label3 As Ixleza.Controls.ILabel
+    Friend WithEvents UltraNumericEditor1 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraColorPicker3 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+    Friend WithEvents UltraToolbarsManager1 As Ixleza.Controls.IToolbar
+    Friend WithEvents NastaveniUkoluZL_Fill_Panel As System.Windows.Forms.Panel
+    Friend WithEvents _NastaveniUkoluZL_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _NastaveniUkoluZL_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _NastaveniUkoluZL_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _NastaveniUkoluZL_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents UltraColorPicker4 As Infragistics.Win.UltraWinEditors.UltraColorPicker
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Layout lives in the designer part; this part adds no behaviour.
+''' </summary>
+Public Class Seznam_Sklad_Vydeje
+
+End Class

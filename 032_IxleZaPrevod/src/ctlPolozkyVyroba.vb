@@ -1,0 +1,6 @@
+''' <summary>
+''' Transfer item grid panel; its grid and toolbars are built by InitializeComponent.
+''' </summary>
+Public Class ctlPolozkyVyroba
+
+End Class

@@ -1,0 +1,30 @@
+Namespace NETCore.Ceny.Enums
+Public Enum RefferencePriceLevel
+  SystemDefault = 0
+  BaseLevel = 1
+  Price2 = 2
+End Enum
+
+''' <summary>
+''' _Standardni is 0, so an unset TypSlevy reads as standard rather than _Nenastaveno.
+''' </summary>
+Public Enum TypSlevy
+  _Nenastaveno = -1
+
+  _Standardni = 0
+  _PomerMOCMarze = 1
+End Enum
+
+Public Enum PriceLevelOption
+  PriorityOnDiscount = 0
+  PriorityOnStoredPrice = 1
+End Enum
+
+Public Enum UpdatePriceCondition
+  _NA = -1
+  All = 1
+  NewBigger = 2
+  NewSmaller = 3
+  NullOnly = 9
+End Enum
+End Namespace

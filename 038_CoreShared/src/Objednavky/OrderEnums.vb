@@ -1,0 +1,45 @@
+Option Explicit On
+Option Strict On
+
+Namespace Objednavky
+
+Public Enum CustomOrderTypes
+  _default = 0
+  _custom = 1
+  _profile = 2
+End Enum
+End Namespace
+
+Namespace Objednavky.Enums
+
+''' <summary>
+''' Immediate is 0, so an unset release type reads as Immediate rather than _NA.
+''' </summary>
+Public Enum OrderReleaseType
+  _NA = -1
+  Immediate = 0
+  Interval = 1
+  ByTransport = 2
+End Enum
+
+Public Enum TypObjednavky
+  _NA = -1
+  Odberatele = 1
+  uDodavatele = 2
+End Enum
+
+''' <summary>
+''' NoLimitation is 0, so it is the value of an unset field.
+''' </summary>
+Public Enum CustomOrderLimitationOptions
+  _NA = -1
+  NoLimitation = 0
+  LargerThanMinimum = 1
+  LargerThanMaximum = 2
+End Enum
+
+Public Enum ExpedicniMoment
+  Ihned = 1
+  Kompletni = 2
+End Enum
+End Namespace

@@ -1,0 +1,109 @@
+Namespace Odberatele
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmPoptavky
+    Inherits Ixleza.Controls.IForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents UltraGroupBox5 As Ixleza.Controls.IGroupBox
+    Friend WithEvents AxCaption1 As Core.AXCaption
+    Friend WithEvents Poptavky1 As Poptavky
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Me.Poptavky1 = New IxleZa.Poptavky.Odberatele.Poptavky()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.UltraGroupBox5 = New Ixleza.Controls.IGroupBox()
+        Me.AxCaption1 = New Core.AXCaption()
+        Me.Panel1.SuspendLayout()
+        CType(Me.UltraGroupBox5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.UltraGroupBox5.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Poptavky1
+        '
+        Me.Poptavky1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Poptavky1.IDKontakt = -1
+        Me.Poptavky1.Location = New System.Drawing.Point(3, 3)
+        Me.Poptavky1.Name = "Poptavky1"
+        Me.Poptavky1.p_DoubleClickAction = IxleZa.Poptavky.Odberatele.Poptavky.AX_DoubleClickAction.OdDblClickDoubleClick
+        Me.Poptavky1.Size = New System.Drawing.Size(788, 446)
+        Me.Poptavky1.TabIndex = 0
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.White
+        Me.Panel1.Controls.Add(Me.UltraGroupBox5)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel1.Location = New System.Drawing.Point(0, 75)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Padding = New System.Windows.Forms.Padding(15)
+        Me.Panel1.Size = New System.Drawing.Size(824, 482)
+        Me.Panel1.TabIndex = 421
+        '
+        'UltraGroupBox5
+        '
+        Appearance1.BackColor = System.Drawing.Color.White
+        Appearance1.BackColor2 = System.Drawing.Color.White
+        Appearance1.BackGradientStyle = Infragistics.Win.GradientStyle.Vertical
+        Appearance1.BorderColor = System.Drawing.Color.Silver
+        Me.UltraGroupBox5.Appearance = Appearance1
+        Me.UltraGroupBox5.BorderStyle = Infragistics.Win.Misc.GroupBoxBorderStyle.RoundedSolid
+        Appearance3.BackColor = System.Drawing.Color.WhiteSmoke
+        Appearance3.BackColor2 = System.Drawing.Color.WhiteSmoke
+        Me.UltraGroupBox5.ContentAreaAppearance = Appearance3
+        Me.UltraGroupBox5.ContentPadding.Top = 3
+        Me.UltraGroupBox5.Controls.Add(Me.Poptavky1)
+        Me.UltraGroupBox5.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.UltraGroupBox5.Location = New System.Drawing.Point(15, 15)
+        Me.UltraGroupBox5.Name = "UltraGroupBox5"
+        Me.UltraGroupBox5.Size = New System.Drawing.Size(794, 452)
+        Me.UltraGroupBox5.TabIndex = 410
+        Me.UltraGroupBox5.TextRenderingMode = Infragistics.Win.TextRenderingMode.GdiPlus
+        '
+        'AxCaption1
+        '
+        Me.AxCaption1.BackColor = System.Drawing.Color.White
+        Me.AxCaption1.Caption = "Poptávky zákazníků"
+        Me.AxCaption1.Description = "Seznam poptávek zákazníků"
+        Me.AxCaption1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.AxCaption1.Image = Global.IxleZa.Poptavky.My.Resources.Resources.Edit_Text_Document_Move_Up
+        Me.AxCaption1.Location = New System.Drawing.Point(0, 0)
+        Me.AxCaption1.Name = "AxCaption1"
+        Me.AxCaption1.Size = New System.Drawing.Size(824, 75)
+        Me.AxCaption1.TabIndex = 422
+        '
+        'FrmPoptavky
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ClientSize = New System.Drawing.Size(824, 557)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.AxCaption1)
+        Me.Name = "FrmPoptavky"
+        Me.Tag = "<LS:56#>"
+        Me.Text = "Poptávky zákazníků"
+        Me.Panel1.ResumeLayout(False)
+        CType(Me.UltraGroupBox5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.UltraGroupBox5.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class
+End Namespace

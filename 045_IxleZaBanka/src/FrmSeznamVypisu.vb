@@ -1,0 +1,9 @@
+Public Class FrmSeznamVypisu
+    Private Sub FrmSeznamVypisu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Any exception from loading is discarded, so the form still opens.
+        Try
+            Synaptic_Banka_Vypisy1.Nacist()
+        Catch ex As Exception
+        End Try
+    End Sub
+End Class

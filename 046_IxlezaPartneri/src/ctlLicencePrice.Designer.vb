@@ -1,0 +1,825 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ctlLicencePrice
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance15 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance113 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance87 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance105 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance138 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance84 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance83 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance85 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance23 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance4 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance9 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance88 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance144 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance26 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance145 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance86 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance122 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance77 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance22 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance111 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim EditorButton1 As Infragistics.Win.UltraWinEditors.EditorButton = New Infragistics.Win.UltraWinEditors.EditorButton("Get")
+        Dim Appearance27 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance136 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance143 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Me.lblMena1 = New Ixleza.Controls.ILabel()
+        Me.nm_MJ_PredSlevou_sDPH = New Ixleza.Controls.INumericEditor()
+        Me.lblMena9 = New Ixleza.Controls.ILabel()
+        Me.Label18 = New Ixleza.Controls.ILabel()
+        Me.UltraLabel8 = New Ixleza.Controls.ILabel()
+        Me.lblMena8 = New Ixleza.Controls.ILabel()
+        Me.Label17 = New Ixleza.Controls.ILabel()
+        Me.UltraLabel10 = New Ixleza.Controls.ILabel()
+        Me.nm_Celkem_PredSlevou_BezDPH = New Ixleza.Controls.INumericEditor()
+        Me.nm_Celkem_PredSlevou_sDPH = New Ixleza.Controls.INumericEditor()
+        Me.Label16 = New Ixleza.Controls.ILabel()
+        Me.nm_MJ_PoSleve_sDPH = New Ixleza.Controls.INumericEditor()
+        Me.nm_MJ_PredSlevou_BezDPH = New Ixleza.Controls.INumericEditor()
+        Me.lblMena7 = New Ixleza.Controls.ILabel()
+        Me.UltraLabel5 = New Ixleza.Controls.ILabel()
+        Me.nmeSlevaCastka = New Ixleza.Controls.INumericEditor()
+        Me.Label12 = New Ixleza.Controls.ILabel()
+        Me.nm_Celkem_PoSleve_BezDPH = New Ixleza.Controls.INumericEditor()
+        Me.nm_MJ_PoSleve_BezDPH = New Ixleza.Controls.INumericEditor()
+        Me.lblMena4 = New Ixleza.Controls.ILabel()
+        Me.Label1 = New Ixleza.Controls.ILabel()
+        Me.lblMena3 = New Ixleza.Controls.ILabel()
+        Me.lblMena6 = New Ixleza.Controls.ILabel()
+        Me.lblMena5 = New Ixleza.Controls.ILabel()
+        Me.Label4 = New Ixleza.Controls.ILabel()
+        Me.lblMena2 = New Ixleza.Controls.ILabel()
+        Me.nm_Celkem_PoSleve_sDPH = New Ixleza.Controls.INumericEditor()
+        Me.UltraLabel3 = New Ixleza.Controls.ILabel()
+        Me.nmDPHProcenta = New Ixleza.Controls.INumericEditor()
+        Me.Label2 = New Ixleza.Controls.ILabel()
+        Me.Label6 = New Ixleza.Controls.ILabel()
+        Me.cboSazbaDPH = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.nmeMnozstvi = New Ixleza.Controls.INumericEditor()
+        Me.cboMJednotky = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Label10 = New Ixleza.Controls.ILabel()
+        Me.Label14 = New Ixleza.Controls.ILabel()
+        Me.nmeSlevaProc = New Ixleza.Controls.INumericEditor()
+        Me.ILabel1 = New Ixleza.Controls.ILabel()
+        CType(Me.nm_MJ_PredSlevou_sDPH, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nm_Celkem_PredSlevou_BezDPH, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nm_Celkem_PredSlevou_sDPH, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nm_MJ_PoSleve_sDPH, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nm_MJ_PredSlevou_BezDPH, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nmeSlevaCastka, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nm_Celkem_PoSleve_BezDPH, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nm_MJ_PoSleve_BezDPH, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nm_Celkem_PoSleve_sDPH, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nmDPHProcenta, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cboSazbaDPH, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nmeMnozstvi, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cboMJednotky, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel1.SuspendLayout()
+        CType(Me.nmeSlevaProc, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'lblMena1
+        '
+        Appearance1.TextHAlignAsString = "Left"
+        Appearance1.TextVAlignAsString = "Middle"
+        Me.lblMena1.Appearance = Appearance1
+        Me.lblMena1.AutoTranslate = True
+        Me.lblMena1.BackColorInternal = System.Drawing.Color.Transparent
+        Me.lblMena1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblMena1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblMena1.Location = New System.Drawing.Point(246, 31)
+        Me.lblMena1.Name = "lblMena1"
+        Me.lblMena1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblMena1.Size = New System.Drawing.Size(38, 18)
+        Me.lblMena1.TabIndex = 507
+        Me.lblMena1.Text = "---"
+        '
+        'nm_MJ_PredSlevou_sDPH
+        '
+        Me.nm_MJ_PredSlevou_sDPH.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nm_MJ_PredSlevou_sDPH.FormatString = "# ### ##0.00"
+        Me.nm_MJ_PredSlevou_sDPH.Location = New System.Drawing.Point(430, 30)
+        Me.nm_MJ_PredSlevou_sDPH.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_MJ_PredSlevou_sDPH.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_MJ_PredSlevou_sDPH.MaskInput = "-nnnnnnnn.nn"
+        Me.nm_MJ_PredSlevou_sDPH.Name = "nm_MJ_PredSlevou_sDPH"
+        Me.nm_MJ_PredSlevou_sDPH.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nm_MJ_PredSlevou_sDPH.Size = New System.Drawing.Size(88, 19)
+        Me.nm_MJ_PredSlevou_sDPH.TabIndex = 503
+        Me.nm_MJ_PredSlevou_sDPH.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        Me.nm_MJ_PredSlevou_sDPH.TabStop = False
+        '
+        'lblMena9
+        '
+        Appearance15.TextHAlignAsString = "Left"
+        Appearance15.TextVAlignAsString = "Middle"
+        Me.lblMena9.Appearance = Appearance15
+        Me.lblMena9.AutoTranslate = True
+        Me.lblMena9.BackColorInternal = System.Drawing.Color.Transparent
+        Me.lblMena9.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblMena9.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblMena9.Location = New System.Drawing.Point(520, 32)
+        Me.lblMena9.Name = "lblMena9"
+        Me.lblMena9.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblMena9.Size = New System.Drawing.Size(38, 18)
+        Me.lblMena9.TabIndex = 464
+        Me.lblMena9.Text = "---"
+        '
+        'Label18
+        '
+        Appearance113.TextHAlignAsString = "Right"
+        Appearance113.TextVAlignAsString = "Middle"
+        Me.Label18.Appearance = Appearance113
+        Me.Label18.AutoTranslate = True
+        Me.Label18.BackColorInternal = System.Drawing.Color.Transparent
+        Me.Label18.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label18.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label18.Location = New System.Drawing.Point(4, 93)
+        Me.Label18.Name = "Label18"
+        Me.Label18.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label18.Size = New System.Drawing.Size(156, 20)
+        Me.Label18.TabIndex = 439
+        Me.Label18.Tag = "<LS:477#>"
+        Me.Label18.Text = "Sleva - částka :"
+        '
+        'UltraLabel8
+        '
+        Appearance87.TextHAlignAsString = "Right"
+        Appearance87.TextVAlignAsString = "Middle"
+        Me.UltraLabel8.Appearance = Appearance87
+        Me.UltraLabel8.AutoTranslate = True
+        Me.UltraLabel8.BackColorInternal = System.Drawing.Color.Transparent
+        Me.UltraLabel8.Cursor = System.Windows.Forms.Cursors.Default
+        Me.UltraLabel8.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.UltraLabel8.Location = New System.Drawing.Point(280, 30)
+        Me.UltraLabel8.Name = "UltraLabel8"
+        Me.UltraLabel8.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.UltraLabel8.Size = New System.Drawing.Size(146, 20)
+        Me.UltraLabel8.TabIndex = 463
+        Me.UltraLabel8.Tag = ""
+        Me.UltraLabel8.Text = "Za MJ (s DPH) :"
+        '
+        'lblMena8
+        '
+        Appearance105.TextHAlignAsString = "Left"
+        Appearance105.TextVAlignAsString = "Middle"
+        Me.lblMena8.Appearance = Appearance105
+        Me.lblMena8.AutoTranslate = True
+        Me.lblMena8.BackColorInternal = System.Drawing.Color.Transparent
+        Me.lblMena8.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblMena8.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblMena8.Location = New System.Drawing.Point(520, 51)
+        Me.lblMena8.Name = "lblMena8"
+        Me.lblMena8.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblMena8.Size = New System.Drawing.Size(38, 18)
+        Me.lblMena8.TabIndex = 461
+        Me.lblMena8.Text = "---"
+        '
+        'Label17
+        '
+        Appearance138.TextHAlignAsString = "Right"
+        Appearance138.TextVAlignAsString = "Middle"
+        Me.Label17.Appearance = Appearance138
+        Me.Label17.AutoTranslate = True
+        Me.Label17.BackColorInternal = System.Drawing.Color.Transparent
+        Me.Label17.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label17.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label17.Location = New System.Drawing.Point(4, 30)
+        Me.Label17.Name = "Label17"
+        Me.Label17.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label17.Size = New System.Drawing.Size(156, 20)
+        Me.Label17.TabIndex = 437
+        Me.Label17.Tag = "<LS:474#>"
+        Me.Label17.Text = "Cena za MJ bez DPH :"
+        '
+        'UltraLabel10
+        '
+        Appearance84.TextHAlignAsString = "Right"
+        Appearance84.TextVAlignAsString = "Middle"
+        Me.UltraLabel10.Appearance = Appearance84
+        Me.UltraLabel10.AutoTranslate = True
+        Me.UltraLabel10.BackColorInternal = System.Drawing.Color.Transparent
+        Me.UltraLabel10.Cursor = System.Windows.Forms.Cursors.Default
+        Me.UltraLabel10.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.UltraLabel10.Location = New System.Drawing.Point(280, 51)
+        Me.UltraLabel10.Name = "UltraLabel10"
+        Me.UltraLabel10.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.UltraLabel10.Size = New System.Drawing.Size(146, 19)
+        Me.UltraLabel10.TabIndex = 460
+        Me.UltraLabel10.Tag = ""
+        Me.UltraLabel10.Text = "Celkem (s DPH) :"
+        '
+        'nm_Celkem_PredSlevou_BezDPH
+        '
+        Me.nm_Celkem_PredSlevou_BezDPH.AlwaysInEditMode = True
+        Me.nm_Celkem_PredSlevou_BezDPH.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nm_Celkem_PredSlevou_BezDPH.FormatString = "# ### ##0.00"
+        Me.nm_Celkem_PredSlevou_BezDPH.Location = New System.Drawing.Point(162, 51)
+        Me.nm_Celkem_PredSlevou_BezDPH.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_Celkem_PredSlevou_BezDPH.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_Celkem_PredSlevou_BezDPH.MaskInput = "-nnnnnnnn.nn"
+        Me.nm_Celkem_PredSlevou_BezDPH.Name = "nm_Celkem_PredSlevou_BezDPH"
+        Me.nm_Celkem_PredSlevou_BezDPH.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nm_Celkem_PredSlevou_BezDPH.Size = New System.Drawing.Size(82, 19)
+        Me.nm_Celkem_PredSlevou_BezDPH.TabIndex = 1
+        Me.nm_Celkem_PredSlevou_BezDPH.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        '
+        'nm_Celkem_PredSlevou_sDPH
+        '
+        Me.nm_Celkem_PredSlevou_sDPH.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nm_Celkem_PredSlevou_sDPH.FormatString = "# ### ##0.00"
+        Me.nm_Celkem_PredSlevou_sDPH.Location = New System.Drawing.Point(430, 51)
+        Me.nm_Celkem_PredSlevou_sDPH.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_Celkem_PredSlevou_sDPH.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_Celkem_PredSlevou_sDPH.MaskInput = "-nnnnnnnn.nn"
+        Me.nm_Celkem_PredSlevou_sDPH.Name = "nm_Celkem_PredSlevou_sDPH"
+        Me.nm_Celkem_PredSlevou_sDPH.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nm_Celkem_PredSlevou_sDPH.ReadOnly = True
+        Me.nm_Celkem_PredSlevou_sDPH.Size = New System.Drawing.Size(88, 19)
+        Me.nm_Celkem_PredSlevou_sDPH.TabIndex = 504
+        Me.nm_Celkem_PredSlevou_sDPH.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        Me.nm_Celkem_PredSlevou_sDPH.TabStop = False
+        '
+        'Label16
+        '
+        Appearance83.TextHAlignAsString = "Right"
+        Appearance83.TextVAlignAsString = "Middle"
+        Me.Label16.Appearance = Appearance83
+        Me.Label16.AutoTranslate = True
+        Me.Label16.BackColorInternal = System.Drawing.Color.Transparent
+        Me.Label16.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label16.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label16.Location = New System.Drawing.Point(4, 51)
+        Me.Label16.Name = "Label16"
+        Me.Label16.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label16.Size = New System.Drawing.Size(156, 20)
+        Me.Label16.TabIndex = 438
+        Me.Label16.Tag = "<LS:475#>"
+        Me.Label16.Text = "Cena celkem bez DPH :"
+        '
+        'nm_MJ_PoSleve_sDPH
+        '
+        Me.nm_MJ_PoSleve_sDPH.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nm_MJ_PoSleve_sDPH.FormatString = "# ### ##0.00"
+        Me.nm_MJ_PoSleve_sDPH.Location = New System.Drawing.Point(430, 115)
+        Me.nm_MJ_PoSleve_sDPH.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_MJ_PoSleve_sDPH.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_MJ_PoSleve_sDPH.MaskInput = "-nnnnnnnn.nn"
+        Me.nm_MJ_PoSleve_sDPH.Name = "nm_MJ_PoSleve_sDPH"
+        Me.nm_MJ_PoSleve_sDPH.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nm_MJ_PoSleve_sDPH.Size = New System.Drawing.Size(88, 19)
+        Me.nm_MJ_PoSleve_sDPH.TabIndex = 505
+        Me.nm_MJ_PoSleve_sDPH.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        Me.nm_MJ_PoSleve_sDPH.TabStop = False
+        '
+        'nm_MJ_PredSlevou_BezDPH
+        '
+        Me.nm_MJ_PredSlevou_BezDPH.AlwaysInEditMode = True
+        Me.nm_MJ_PredSlevou_BezDPH.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nm_MJ_PredSlevou_BezDPH.FormatString = "# ### ##0.00"
+        Me.nm_MJ_PredSlevou_BezDPH.Location = New System.Drawing.Point(162, 30)
+        Me.nm_MJ_PredSlevou_BezDPH.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_MJ_PredSlevou_BezDPH.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_MJ_PredSlevou_BezDPH.MaskInput = "-nnnnnnnn.nn"
+        Me.nm_MJ_PredSlevou_BezDPH.Name = "nm_MJ_PredSlevou_BezDPH"
+        Me.nm_MJ_PredSlevou_BezDPH.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nm_MJ_PredSlevou_BezDPH.Size = New System.Drawing.Size(82, 19)
+        Me.nm_MJ_PredSlevou_BezDPH.TabIndex = 0
+        Me.nm_MJ_PredSlevou_BezDPH.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        '
+        'lblMena7
+        '
+        Appearance85.TextHAlignAsString = "Left"
+        Appearance85.TextVAlignAsString = "Middle"
+        Me.lblMena7.Appearance = Appearance85
+        Me.lblMena7.AutoTranslate = True
+        Me.lblMena7.BackColorInternal = System.Drawing.Color.Transparent
+        Me.lblMena7.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblMena7.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblMena7.Location = New System.Drawing.Point(520, 117)
+        Me.lblMena7.Name = "lblMena7"
+        Me.lblMena7.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblMena7.Size = New System.Drawing.Size(38, 18)
+        Me.lblMena7.TabIndex = 458
+        Me.lblMena7.Text = "---"
+        '
+        'UltraLabel5
+        '
+        Appearance23.TextHAlignAsString = "Right"
+        Appearance23.TextVAlignAsString = "Middle"
+        Me.UltraLabel5.Appearance = Appearance23
+        Me.UltraLabel5.AutoTranslate = True
+        Me.UltraLabel5.BackColorInternal = System.Drawing.Color.Transparent
+        Me.UltraLabel5.Cursor = System.Windows.Forms.Cursors.Default
+        Me.UltraLabel5.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.UltraLabel5.Location = New System.Drawing.Point(177, 33)
+        Me.UltraLabel5.Name = "UltraLabel5"
+        Me.UltraLabel5.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.UltraLabel5.Size = New System.Drawing.Size(10, 10)
+        Me.UltraLabel5.TabIndex = 457
+        Me.UltraLabel5.Tag = "<LS:483#>"
+        Me.UltraLabel5.Text = "Za MJ po slevě (s DPH) :"
+        '
+        'nmeSlevaCastka
+        '
+        Me.nmeSlevaCastka.AlwaysInEditMode = True
+        Me.nmeSlevaCastka.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nmeSlevaCastka.FormatString = "# ### ##0.00"
+        Me.nmeSlevaCastka.Location = New System.Drawing.Point(162, 93)
+        Me.nmeSlevaCastka.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nmeSlevaCastka.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nmeSlevaCastka.MaskInput = "-nnnnnnnn.nn"
+        Me.nmeSlevaCastka.Name = "nmeSlevaCastka"
+        Me.nmeSlevaCastka.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nmeSlevaCastka.Size = New System.Drawing.Size(82, 19)
+        Me.nmeSlevaCastka.TabIndex = 3
+        Me.nmeSlevaCastka.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        '
+        'Label12
+        '
+        Appearance4.TextHAlignAsString = "Right"
+        Appearance4.TextVAlignAsString = "Middle"
+        Me.Label12.Appearance = Appearance4
+        Me.Label12.AutoTranslate = True
+        Me.Label12.BackColorInternal = System.Drawing.Color.Transparent
+        Me.Label12.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label12.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label12.Location = New System.Drawing.Point(4, 135)
+        Me.Label12.Name = "Label12"
+        Me.Label12.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label12.Size = New System.Drawing.Size(156, 20)
+        Me.Label12.TabIndex = 441
+        Me.Label12.Tag = "<LS:479#>"
+        Me.Label12.Text = "Cena celkem po slevě :"
+        '
+        'nm_Celkem_PoSleve_BezDPH
+        '
+        Me.nm_Celkem_PoSleve_BezDPH.AlwaysInEditMode = True
+        Me.nm_Celkem_PoSleve_BezDPH.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nm_Celkem_PoSleve_BezDPH.FormatString = "# ### ##0.00"
+        Me.nm_Celkem_PoSleve_BezDPH.Location = New System.Drawing.Point(162, 135)
+        Me.nm_Celkem_PoSleve_BezDPH.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_Celkem_PoSleve_BezDPH.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_Celkem_PoSleve_BezDPH.MaskInput = "-nnnnnnnn.nn"
+        Me.nm_Celkem_PoSleve_BezDPH.Name = "nm_Celkem_PoSleve_BezDPH"
+        Me.nm_Celkem_PoSleve_BezDPH.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nm_Celkem_PoSleve_BezDPH.Size = New System.Drawing.Size(82, 19)
+        Me.nm_Celkem_PoSleve_BezDPH.TabIndex = 5
+        Me.nm_Celkem_PoSleve_BezDPH.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        '
+        'nm_MJ_PoSleve_BezDPH
+        '
+        Me.nm_MJ_PoSleve_BezDPH.AlwaysInEditMode = True
+        Me.nm_MJ_PoSleve_BezDPH.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nm_MJ_PoSleve_BezDPH.FormatString = "# ### ##0.00"
+        Me.nm_MJ_PoSleve_BezDPH.Location = New System.Drawing.Point(162, 114)
+        Me.nm_MJ_PoSleve_BezDPH.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_MJ_PoSleve_BezDPH.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_MJ_PoSleve_BezDPH.MaskInput = "-nnnnnnnn.nn"
+        Me.nm_MJ_PoSleve_BezDPH.Name = "nm_MJ_PoSleve_BezDPH"
+        Me.nm_MJ_PoSleve_BezDPH.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nm_MJ_PoSleve_BezDPH.Size = New System.Drawing.Size(82, 19)
+        Me.nm_MJ_PoSleve_BezDPH.TabIndex = 4
+        Me.nm_MJ_PoSleve_BezDPH.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        '
+        'lblMena4
+        '
+        Appearance9.TextHAlignAsString = "Left"
+        Appearance9.TextVAlignAsString = "Middle"
+        Me.lblMena4.Appearance = Appearance9
+        Me.lblMena4.AutoTranslate = True
+        Me.lblMena4.BackColorInternal = System.Drawing.Color.Transparent
+        Me.lblMena4.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblMena4.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblMena4.Location = New System.Drawing.Point(246, 116)
+        Me.lblMena4.Name = "lblMena4"
+        Me.lblMena4.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblMena4.Size = New System.Drawing.Size(38, 18)
+        Me.lblMena4.TabIndex = 453
+        Me.lblMena4.Text = "---"
+        '
+        'Label1
+        '
+        Appearance88.TextHAlignAsString = "Right"
+        Appearance88.TextVAlignAsString = "Middle"
+        Me.Label1.Appearance = Appearance88
+        Me.Label1.AutoTranslate = True
+        Me.Label1.BackColorInternal = System.Drawing.Color.Transparent
+        Me.Label1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label1.Location = New System.Drawing.Point(4, 114)
+        Me.Label1.Name = "Label1"
+        Me.Label1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label1.Size = New System.Drawing.Size(156, 20)
+        Me.Label1.TabIndex = 452
+        Me.Label1.Tag = "<LS:478#>"
+        Me.Label1.Text = "Cena za MJ po slevě :"
+        '
+        'lblMena3
+        '
+        Appearance144.TextHAlignAsString = "Left"
+        Appearance144.TextVAlignAsString = "Middle"
+        Me.lblMena3.Appearance = Appearance144
+        Me.lblMena3.AutoTranslate = True
+        Me.lblMena3.BackColorInternal = System.Drawing.Color.Transparent
+        Me.lblMena3.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblMena3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblMena3.Location = New System.Drawing.Point(246, 95)
+        Me.lblMena3.Name = "lblMena3"
+        Me.lblMena3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblMena3.Size = New System.Drawing.Size(38, 18)
+        Me.lblMena3.TabIndex = 445
+        Me.lblMena3.Text = "---"
+        '
+        'lblMena6
+        '
+        Appearance26.TextHAlignAsString = "Left"
+        Appearance26.TextVAlignAsString = "Middle"
+        Me.lblMena6.Appearance = Appearance26
+        Me.lblMena6.AutoTranslate = True
+        Me.lblMena6.BackColorInternal = System.Drawing.Color.Transparent
+        Me.lblMena6.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblMena6.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblMena6.Location = New System.Drawing.Point(520, 136)
+        Me.lblMena6.Name = "lblMena6"
+        Me.lblMena6.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblMena6.Size = New System.Drawing.Size(38, 18)
+        Me.lblMena6.TabIndex = 451
+        Me.lblMena6.Text = "---"
+        '
+        'lblMena5
+        '
+        Appearance145.TextHAlignAsString = "Left"
+        Appearance145.TextVAlignAsString = "Middle"
+        Me.lblMena5.Appearance = Appearance145
+        Me.lblMena5.AutoTranslate = True
+        Me.lblMena5.BackColorInternal = System.Drawing.Color.Transparent
+        Me.lblMena5.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblMena5.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblMena5.Location = New System.Drawing.Point(246, 137)
+        Me.lblMena5.Name = "lblMena5"
+        Me.lblMena5.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblMena5.Size = New System.Drawing.Size(38, 18)
+        Me.lblMena5.TabIndex = 446
+        Me.lblMena5.Text = "---"
+        '
+        'Label4
+        '
+        Appearance86.TextHAlignAsString = "Right"
+        Appearance86.TextVAlignAsString = "Middle"
+        Me.Label4.Appearance = Appearance86
+        Me.Label4.AutoTranslate = True
+        Me.Label4.BackColorInternal = System.Drawing.Color.Transparent
+        Me.Label4.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label4.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label4.Location = New System.Drawing.Point(280, 136)
+        Me.Label4.Name = "Label4"
+        Me.Label4.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label4.Size = New System.Drawing.Size(146, 19)
+        Me.Label4.TabIndex = 450
+        Me.Label4.Tag = "<LS:484#>"
+        Me.Label4.Text = "Celkem po slevě (s DPH) :"
+        '
+        'lblMena2
+        '
+        Appearance122.TextHAlignAsString = "Left"
+        Appearance122.TextVAlignAsString = "Middle"
+        Me.lblMena2.Appearance = Appearance122
+        Me.lblMena2.AutoTranslate = True
+        Me.lblMena2.BackColorInternal = System.Drawing.Color.Transparent
+        Me.lblMena2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblMena2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblMena2.Location = New System.Drawing.Point(246, 53)
+        Me.lblMena2.Name = "lblMena2"
+        Me.lblMena2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblMena2.Size = New System.Drawing.Size(38, 18)
+        Me.lblMena2.TabIndex = 443
+        Me.lblMena2.Text = "---"
+        '
+        'nm_Celkem_PoSleve_sDPH
+        '
+        Me.nm_Celkem_PoSleve_sDPH.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nm_Celkem_PoSleve_sDPH.FormatString = "# ### ##0.00"
+        Me.nm_Celkem_PoSleve_sDPH.Location = New System.Drawing.Point(430, 136)
+        Me.nm_Celkem_PoSleve_sDPH.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_Celkem_PoSleve_sDPH.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nm_Celkem_PoSleve_sDPH.MaskInput = "-nnnnnnnn.nn"
+        Me.nm_Celkem_PoSleve_sDPH.Name = "nm_Celkem_PoSleve_sDPH"
+        Me.nm_Celkem_PoSleve_sDPH.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nm_Celkem_PoSleve_sDPH.ReadOnly = True
+        Me.nm_Celkem_PoSleve_sDPH.Size = New System.Drawing.Size(88, 19)
+        Me.nm_Celkem_PoSleve_sDPH.TabIndex = 506
+        Me.nm_Celkem_PoSleve_sDPH.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        Me.nm_Celkem_PoSleve_sDPH.TabStop = False
+        '
+        'UltraLabel3
+        '
+        Appearance77.TextHAlignAsString = "Left"
+        Appearance77.TextVAlignAsString = "Middle"
+        Me.UltraLabel3.Appearance = Appearance77
+        Me.UltraLabel3.AutoTranslate = True
+        Me.UltraLabel3.BackColorInternal = System.Drawing.Color.Transparent
+        Me.UltraLabel3.Cursor = System.Windows.Forms.Cursors.Default
+        Me.UltraLabel3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.UltraLabel3.Location = New System.Drawing.Point(595, 4)
+        Me.UltraLabel3.Name = "UltraLabel3"
+        Me.UltraLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.UltraLabel3.Size = New System.Drawing.Size(27, 20)
+        Me.UltraLabel3.TabIndex = 455
+        Me.UltraLabel3.Text = "%"
+        '
+        'nmDPHProcenta
+        '
+        Me.nmDPHProcenta.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nmDPHProcenta.ButtonStyle = Infragistics.Win.UIElementButtonStyle.WindowsVistaButton
+        Me.nmDPHProcenta.FormatString = "## ### ##0.00"
+        Me.nmDPHProcenta.Location = New System.Drawing.Point(520, 4)
+        Me.nmDPHProcenta.MaskInput = "-nn.nn"
+        Me.nmDPHProcenta.MaxValue = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.nmDPHProcenta.MinValue = New Decimal(New Integer() {100, 0, 0, -2147483648})
+        Me.nmDPHProcenta.Name = "nmDPHProcenta"
+        Me.nmDPHProcenta.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nmDPHProcenta.Size = New System.Drawing.Size(69, 19)
+        Me.nmDPHProcenta.SpinButtonDisplayStyle = Infragistics.Win.ButtonDisplayStyle.Always
+        Me.nmDPHProcenta.TabIndex = 502
+        Me.nmDPHProcenta.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        Me.nmDPHProcenta.TabStop = False
+        '
+        'Label2
+        '
+        Appearance22.TextHAlignAsString = "Right"
+        Appearance22.TextVAlignAsString = "Middle"
+        Me.Label2.Appearance = Appearance22
+        Me.Label2.AutoTranslate = True
+        Me.Label2.BackColorInternal = System.Drawing.Color.Transparent
+        Me.Label2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label2.Location = New System.Drawing.Point(352, 4)
+        Me.Label2.Name = "Label2"
+        Me.Label2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label2.Size = New System.Drawing.Size(76, 20)
+        Me.Label2.TabIndex = 449
+        Me.Label2.Tag = "<LS:480#>"
+        Me.Label2.Text = "Sazba DPH :"
+        '
+        'Label6
+        '
+        Appearance111.TextHAlignAsString = "Right"
+        Appearance111.TextVAlignAsString = "Middle"
+        Me.Label6.Appearance = Appearance111
+        Me.Label6.AutoTranslate = True
+        Me.Label6.BackColorInternal = System.Drawing.Color.Transparent
+        Me.Label6.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label6.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label6.Location = New System.Drawing.Point(4, 4)
+        Me.Label6.Name = "Label6"
+        Me.Label6.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label6.Size = New System.Drawing.Size(156, 18)
+        Me.Label6.TabIndex = 436
+        Me.Label6.Tag = "<LS:473#>"
+        Me.Label6.Text = "Množství MJ :"
+        '
+        'cboSazbaDPH
+        '
+        Me.cboSazbaDPH.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.cboSazbaDPH.ButtonStyle = Infragistics.Win.UIElementButtonStyle.Button3D
+        Me.cboSazbaDPH.DropDownStyle = Infragistics.Win.DropDownStyle.DropDown
+        Me.cboSazbaDPH.Location = New System.Drawing.Point(430, 4)
+        Me.cboSazbaDPH.Name = "cboSazbaDPH"
+        Me.cboSazbaDPH.Size = New System.Drawing.Size(88, 19)
+        Me.cboSazbaDPH.TabIndex = 501
+        Me.cboSazbaDPH.TabStop = False
+        '
+        'nmeMnozstvi
+        '
+        Me.nmeMnozstvi.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nmeMnozstvi.FormatString = "#0.00"
+        Me.nmeMnozstvi.Location = New System.Drawing.Point(162, 4)
+        Me.nmeMnozstvi.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nmeMnozstvi.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nmeMnozstvi.MaskInput = "-nnnnnnn.nn"
+        Me.nmeMnozstvi.Name = "nmeMnozstvi"
+        Me.nmeMnozstvi.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nmeMnozstvi.Size = New System.Drawing.Size(82, 19)
+        Me.nmeMnozstvi.TabIndex = 0
+        Me.nmeMnozstvi.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        Me.nmeMnozstvi.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'cboMJednotky
+        '
+        Me.cboMJednotky.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        EditorButton1.ButtonStyle = Infragistics.Win.UIElementButtonStyle.WindowsVistaButton
+        EditorButton1.Key = "Get"
+        EditorButton1.Text = "..."
+        Me.cboMJednotky.ButtonsRight.Add(EditorButton1)
+        Me.cboMJednotky.ButtonStyle = Infragistics.Win.UIElementButtonStyle.WindowsVistaButton
+        Me.cboMJednotky.DropDownStyle = Infragistics.Win.DropDownStyle.DropDown
+        Me.cboMJednotky.Location = New System.Drawing.Point(246, 4)
+        Me.cboMJednotky.Name = "cboMJednotky"
+        Me.cboMJednotky.Size = New System.Drawing.Size(84, 19)
+        Me.cboMJednotky.TabIndex = 500
+        Me.cboMJednotky.TabStop = False
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.Label6)
+        Me.Panel1.Controls.Add(Me.cboMJednotky)
+        Me.Panel1.Controls.Add(Me.cboSazbaDPH)
+        Me.Panel1.Controls.Add(Me.Label2)
+        Me.Panel1.Controls.Add(Me.nmeMnozstvi)
+        Me.Panel1.Controls.Add(Me.nmDPHProcenta)
+        Me.Panel1.Controls.Add(Me.UltraLabel3)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Location = New System.Drawing.Point(0, 0)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(612, 28)
+        Me.Panel1.TabIndex = 0
+        '
+        'Label10
+        '
+        Appearance27.TextHAlignAsString = "Left"
+        Appearance27.TextVAlignAsString = "Middle"
+        Me.Label10.Appearance = Appearance27
+        Me.Label10.AutoTranslate = True
+        Me.Label10.BackColorInternal = System.Drawing.Color.Transparent
+        Me.Label10.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label10.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label10.Location = New System.Drawing.Point(246, 74)
+        Me.Label10.Name = "Label10"
+        Me.Label10.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label10.Size = New System.Drawing.Size(38, 18)
+        Me.Label10.TabIndex = 444
+        Me.Label10.Text = "%"
+        '
+        'Label14
+        '
+        Appearance136.TextHAlignAsString = "Right"
+        Appearance136.TextVAlignAsString = "Middle"
+        Me.Label14.Appearance = Appearance136
+        Me.Label14.AutoTranslate = True
+        Me.Label14.BackColorInternal = System.Drawing.Color.Transparent
+        Me.Label14.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label14.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label14.Location = New System.Drawing.Point(4, 72)
+        Me.Label14.Name = "Label14"
+        Me.Label14.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label14.Size = New System.Drawing.Size(156, 20)
+        Me.Label14.TabIndex = 440
+        Me.Label14.Tag = "<LS:476#>"
+        Me.Label14.Text = "Sleva - % :"
+        '
+        'nmeSlevaProc
+        '
+        Me.nmeSlevaProc.AlwaysInEditMode = True
+        Me.nmeSlevaProc.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.nmeSlevaProc.FormatString = "#0.00"
+        Me.nmeSlevaProc.Location = New System.Drawing.Point(162, 72)
+        Me.nmeSlevaProc.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nmeSlevaProc.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
+        Me.nmeSlevaProc.MaskInput = "-nnnnn.nnn"
+        Me.nmeSlevaProc.Name = "nmeSlevaProc"
+        Me.nmeSlevaProc.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.nmeSlevaProc.Size = New System.Drawing.Size(82, 19)
+        Me.nmeSlevaProc.TabIndex = 2
+        Me.nmeSlevaProc.TabNavigation = Infragistics.Win.UltraWinMaskedEdit.MaskedEditTabNavigation.NextControl
+        '
+        'ILabel1
+        '
+        Appearance143.TextHAlignAsString = "Right"
+        Appearance143.TextVAlignAsString = "Middle"
+        Me.ILabel1.Appearance = Appearance143
+        Me.ILabel1.AutoTranslate = True
+        Me.ILabel1.BackColorInternal = System.Drawing.Color.Transparent
+        Me.ILabel1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ILabel1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ILabel1.Location = New System.Drawing.Point(280, 115)
+        Me.ILabel1.Name = "ILabel1"
+        Me.ILabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ILabel1.Size = New System.Drawing.Size(146, 19)
+        Me.ILabel1.TabIndex = 508
+        Me.ILabel1.Tag = ""
+        Me.ILabel1.Text = "Za MJ po slevě (s DPH) :"
+        '
+        'ctlCeny
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.ILabel1)
+        Me.Controls.Add(Me.lblMena1)
+        Me.Controls.Add(Me.nmeSlevaProc)
+        Me.Controls.Add(Me.nm_MJ_PredSlevou_sDPH)
+        Me.Controls.Add(Me.Label14)
+        Me.Controls.Add(Me.lblMena9)
+        Me.Controls.Add(Me.Label18)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.UltraLabel8)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.lblMena8)
+        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.Label17)
+        Me.Controls.Add(Me.nm_Celkem_PoSleve_sDPH)
+        Me.Controls.Add(Me.UltraLabel10)
+        Me.Controls.Add(Me.lblMena2)
+        Me.Controls.Add(Me.nm_Celkem_PredSlevou_BezDPH)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.nm_Celkem_PredSlevou_sDPH)
+        Me.Controls.Add(Me.lblMena5)
+        Me.Controls.Add(Me.lblMena6)
+        Me.Controls.Add(Me.nm_MJ_PoSleve_sDPH)
+        Me.Controls.Add(Me.lblMena3)
+        Me.Controls.Add(Me.nm_MJ_PredSlevou_BezDPH)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblMena7)
+        Me.Controls.Add(Me.lblMena4)
+        Me.Controls.Add(Me.UltraLabel5)
+        Me.Controls.Add(Me.nm_MJ_PoSleve_BezDPH)
+        Me.Controls.Add(Me.nmeSlevaCastka)
+        Me.Controls.Add(Me.nm_Celkem_PoSleve_BezDPH)
+        Me.Controls.Add(Me.Label12)
+        Me.Name = "ctlCeny"
+        Me.Size = New System.Drawing.Size(612, 250)
+        CType(Me.nm_MJ_PredSlevou_sDPH, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nm_Celkem_PredSlevou_BezDPH, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nm_Celkem_PredSlevou_sDPH, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nm_MJ_PoSleve_sDPH, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nm_MJ_PredSlevou_BezDPH, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nmeSlevaCastka, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nm_Celkem_PoSleve_BezDPH, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nm_MJ_PoSleve_BezDPH, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nm_Celkem_PoSleve_sDPH, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nmDPHProcenta, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cboSazbaDPH, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nmeMnozstvi, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cboMJednotky, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        CType(Me.nmeSlevaProc, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Public WithEvents nm_MJ_PredSlevou_sDPH As Ixleza.Controls.INumericEditor
+    Public WithEvents lblMena9 As Ixleza.Controls.ILabel
+    Public WithEvents UltraLabel8 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena8 As Ixleza.Controls.ILabel
+    Public WithEvents UltraLabel10 As Ixleza.Controls.ILabel
+    Public WithEvents nm_Celkem_PredSlevou_sDPH As Ixleza.Controls.INumericEditor
+    Public WithEvents UltraLabel3 As Ixleza.Controls.ILabel
+    Public WithEvents nmDPHProcenta As Ixleza.Controls.INumericEditor
+    Public WithEvents Label2 As Ixleza.Controls.ILabel
+    Public WithEvents Label6 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena2 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena3 As Ixleza.Controls.ILabel
+    Public WithEvents cboSazbaDPH As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Public WithEvents Label16 As Ixleza.Controls.ILabel
+    Public WithEvents Label17 As Ixleza.Controls.ILabel
+    Public WithEvents Label18 As Ixleza.Controls.ILabel
+    Public WithEvents nmeMnozstvi As Ixleza.Controls.INumericEditor
+    Public WithEvents cboMJednotky As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Public WithEvents Label12 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena5 As Ixleza.Controls.ILabel
+    Public WithEvents nm_Celkem_PoSleve_sDPH As Ixleza.Controls.INumericEditor
+    Public WithEvents Label4 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena6 As Ixleza.Controls.ILabel
+    Public WithEvents Label1 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena4 As Ixleza.Controls.ILabel
+    Public WithEvents nm_MJ_PoSleve_sDPH As Ixleza.Controls.INumericEditor
+    Public WithEvents UltraLabel5 As Ixleza.Controls.ILabel
+    Public WithEvents lblMena7 As Ixleza.Controls.ILabel
+    Public WithEvents Panel1 As System.Windows.Forms.Panel
+    Public WithEvents lblMena1 As Ixleza.Controls.ILabel
+    Public WithEvents Label10 As Ixleza.Controls.ILabel
+    Public WithEvents Label14 As Ixleza.Controls.ILabel
+    Private WithEvents nmeSlevaCastka As Ixleza.Controls.INumericEditor
+    Private WithEvents nm_MJ_PredSlevou_BezDPH As Ixleza.Controls.INumericEditor
+    Private WithEvents nm_Celkem_PredSlevou_BezDPH As Ixleza.Controls.INumericEditor
+    Private WithEvents nm_Celkem_PoSleve_BezDPH As Ixleza.Controls.INumericEditor
+    Private WithEvents nm_MJ_PoSleve_BezDPH As Ixleza.Controls.INumericEditor
+    Private WithEvents nmeSlevaProc As Ixleza.Controls.INumericEditor
+    Public WithEvents ILabel1 As Ixleza.Controls.ILabel
+End Class
