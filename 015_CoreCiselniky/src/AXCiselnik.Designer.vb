@@ -12,7 +12,7 @@ Partial Class AXCiselnik
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
     Friend WithEvents UltraToolbarsManager1 As Ixleza.Controls.IToolbar
-    Friend WithEvents GrdCiselnik As Core.Ciselniky.IxleZaGrid
+    Friend WithEvents GrdCiselnik As Core.IxleZaGrid
     Friend WithEvents _UltraTabPageControl1_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _UltraTabPageControl1_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
@@ -71,7 +71,7 @@ Partial Class AXCiselnik
         Dim Appearance20 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Me.UltraToolbarsManager1 = New Ixleza.Controls.IToolbar()
         Me.Panel2 = New System.Windows.Forms.Panel()
-        Me.GrdCiselnik = New Core.Ciselniky.IxleZaGrid()
+        Me.GrdCiselnik = New Core.IxleZaGrid()
         Me._Panel2_Toolbars_Dock_Area_Left = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me._Panel2_Toolbars_Dock_Area_Right = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me._Panel2_Toolbars_Dock_Area_Top = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()

@@ -555,7 +555,7 @@ Partial Class Add_Ciselnik
         Me.IFormMainBar1.Padding = New System.Windows.Forms.Padding(10, 10, 0, 10)
         Me.IFormMainBar1.SearchText = ""
         Me.IFormMainBar1.Size = New System.Drawing.Size(489, 35)
-        Me.IFormMainBar1.StartDateRange = Ixleza.Controls.IFormMainBar.StartDateRanges.Today
+        Me.IFormMainBar1.StartDateRange = Ixleza.Controls.IFormMainBar.StartDateRanges.LastDay
         Me.InboxControlStyler1.SetStyleSettings(Me.IFormMainBar1, New Infragistics.Win.AppStyling.Runtime.InboxControlStyleSettings(Infragistics.Win.DefaultableBoolean.[Default]))
         Me.IFormMainBar1.TabIndex = 431
         Me.IFormMainBar1.Text = "Číselník"

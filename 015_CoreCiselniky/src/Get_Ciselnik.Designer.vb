@@ -351,7 +351,7 @@ Partial Class Get_Ciselnik
         Me.IFormMainBar1.BackgroundImage = CType(resources.GetObject("IFormMainBar1.BackgroundImage"), System.Drawing.Image)
         Me.IFormMainBar1.DateFrom = New Date(2015, 10, 20, 11, 33, 41, 585)
         Me.IFormMainBar1.DateTo = New Date(2015, 10, 20, 11, 33, 41, 585)
-        Me.IFormMainBar1.DefaultSearchOptions = Ixleza.Controls.SearchOptions.AllFields
+        Me.IFormMainBar1.DefaultSearchOptions = Ixleza.Controls.SearchOptions.Contains
         Me.IFormMainBar1.Description = ""
         Me.IFormMainBar1.Dock = System.Windows.Forms.DockStyle.Top
         Me.IFormMainBar1.FilterDateFrom = True
@@ -364,7 +364,7 @@ Partial Class Get_Ciselnik
         Me.IFormMainBar1.Padding = New System.Windows.Forms.Padding(10, 10, 0, 10)
         Me.IFormMainBar1.SearchText = ""
         Me.IFormMainBar1.Size = New System.Drawing.Size(769, 35)
-        Me.IFormMainBar1.StartDateRange = Ixleza.Controls.IFormMainBar.StartDateRanges.Month
+        Me.IFormMainBar1.StartDateRange = Ixleza.Controls.IFormMainBar.StartDateRanges.LastMonth
         Me.IFormMainBar1.TabIndex = 4
         Me.IFormMainBar1.Text = "Číselník"
         Me.IFormMainBar1.ViewDateSelector = False
