@@ -1,0 +1,13 @@
+#!/usr/bin/env bash
+# Builds the program, starts the database stand-in and starts IxleZa (under Xvfb when no display is set).
+set -euo pipefail
+cd "$(dirname "$0")/.."
+bash scripts/setup.sh
+export MONO_IOMAP=all
+[ -f stubs/SqlServer/start.sh ] && bash stubs/SqlServer/start.sh
+if [ ! -f bin/IxleZa.7.Client.exe ]; then
+  echo "020_IxleZa7Client is not in the build yet."
+  exit 0
+fi
+if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a mono bin/IxleZa.7.Client.exe "$@"; fi
+exec mono bin/IxleZa.7.Client.exe "$@"

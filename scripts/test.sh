@@ -1,0 +1,19 @@
+#!/usr/bin/env bash
+# Builds the solution, starts the database stand-in and runs the tests under Mono (and Xvfb).
+set -euo pipefail
+cd "$(dirname "$0")/.."
+bash scripts/setup.sh
+export MONO_IOMAP=all
+[ -f stubs/SqlServer/start.sh ] && bash stubs/SqlServer/start.sh
+runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+set +e
+xvfb-run -a mono "$runner" bin/IxleZa.Tests.dll -noshadow -parallel none | tee /tmp/ixleza-tests.log
+rc=${PIPESTATUS[0]}
+set -e
+line=$(grep -E "Total: [0-9]+" /tmp/ixleza-tests.log | tail -1)
+total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line")
+errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
+failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line")
+skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$line")
+echo "xunit: $((total - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"
+exit $rc
