@@ -406,7 +406,7 @@ Public Interface IxlezaWEB2Interface
 
     ReadOnly Property SearchLinks() As SearchLinks
     Function SearchLinksByType2(ByVal registeredUser As Boolean) As SearchLinks2
-    ReadOnly Property StockList() As StockList
+    ReadOnly Property StockList() As RALMETECSetting.StockList
     Function FavoritesList(ByVal IDPartner As Integer, ByVal IDProvozovna As Integer, ByVal CarType As Integer) As FavoritesList
     Sub FavoritesDelete(ByVal IDPartner As Integer, ByVal IDProvozovna As Integer, ByVal IDManu As Integer, ByVal CarType As Integer)
     Sub FavoritesAdd(ByVal IDPartner As Integer, ByVal IDProvozovna As Integer, ByVal ManuID As Integer, ByVal ManuName As String, ByVal CarType As Integer)

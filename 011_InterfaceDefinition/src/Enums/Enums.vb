@@ -292,6 +292,7 @@ Namespace Enums
 
 
     Public Enum DetailMainSelectedTabID
+        _Undefinded = -1
         Description = 0
         Replacements = 1
         Suppliers = 2

@@ -980,12 +980,12 @@ Namespace RALMETEC
               If (Item.CatalogItem.Priority = -1) And (stockValue = 0) Then
                 Continue For 'Kdy se nic nepespom, nemuzeme fungovat na LIKE
               Else
-                If cf.ConnectorType = ConnectorTypes.APSi Then
+                If cf.ConnectorType = ConnectorTypes.VelvaLor Then
                   ' Key layout: code match, linked to the system catalog (IDSkupina > 0 gives
                   ' "0"), Alrerex code, stock value, preferred brand, 5 - Priority, then group
                   ' code and ID. With single-digit values, Priority 4 gives "1" and sorts before
                   ' Priority 1, which gives "4".
-                  TmpList.Add(codePriorityFiltered & IIf(Item.CatalogItem.IDSkupina > 0, 0, 1) & itemCode & "_" & Item.CatalogItem.StavySkladu.APSIOnStockSortValue(stockSetting, userStockID) & "_" & brandCodePriority & "_" & (5 - Item.CatalogItem.Priority) & "_" & Item.CatalogItem.KodSkupiny & Item.ID, Item.ID)
+                  TmpList.Add(codePriorityFiltered & IIf(Item.CatalogItem.IDSkupina > 0, 0, 1) & itemCode & "_" & Item.CatalogItem.StavySkladu.VELVALOROnStockSortValue(stockSetting, userStockID) & "_" & brandCodePriority & "_" & (5 - Item.CatalogItem.Priority) & "_" & Item.CatalogItem.KodSkupiny & Item.ID, Item.ID)
                 ElseIf cf.ConnectorType = ConnectorTypes.IxlezaLiteAPPL Then
                   TmpList.Add(codePriorityFiltered & IIf(Item.CatalogItem.IDSkupina > 0, 0, 1) & itemCode & "_" & IIf(Item.CatalogItem.StavySkladu.Sklad_Hlavni_Dispozice > 0, "0", "1") & "_" & brandCodePriority & "_" & (5 - Item.CatalogItem.Priority) & "_" & Item.CatalogItem.KodSkupiny & Item.ID, Item.ID)
                 Else
@@ -996,10 +996,10 @@ Namespace RALMETEC
               ' IIf evaluates both arguments, so both prices are read for every item. moc selects
               ' CenaPultova over CenaProdejni.
               Dim PriceComp As Double = IIf(moc, Item.CatalogItemDetail.Cena.CenaPultova, Item.CatalogItemDetail.Cena.CenaProdejni)
-              If cf.ConnectorType = ConnectorTypes.APSi Then
+              If cf.ConnectorType = ConnectorTypes.VelvaLor Then
                 ' A zero price gives "1", so unpriced items follow priced ones within the same
                 ' stock group.
-                TmpList.Add(codePriorityFiltered & IIf(Item.CatalogItem.IDSkupina > 0, 0, 1) & itemCode & "_" & Item.CatalogItem.StavySkladu.APSIOnStockSortValue(stockSetting, userStockID) & "_" & brandCodePriority & "_" & IIf(PriceComp = 0, "1", "0") & Item.CatalogItem.KodSkupiny & Item.ID, Item.ID)
+                TmpList.Add(codePriorityFiltered & IIf(Item.CatalogItem.IDSkupina > 0, 0, 1) & itemCode & "_" & Item.CatalogItem.StavySkladu.VELVALOROnStockSortValue(stockSetting, userStockID) & "_" & brandCodePriority & "_" & IIf(PriceComp = 0, "1", "0") & Item.CatalogItem.KodSkupiny & Item.ID, Item.ID)
               ElseIf cf.ConnectorType = ConnectorTypes.IxlezaLiteAPPL Then
                 TmpList.Add(codePriorityFiltered & IIf(Item.CatalogItem.IDSkupina > 0, 0, 1) & itemCode & "_" & IIf(Item.CatalogItem.StavySkladu.Sklad_Hlavni_Dispozice > 0, "0", "1") & "_" & brandCodePriority & "_" & IIf(PriceComp = 0, "1", "0") & Item.CatalogItem.KodSkupiny & Item.ID, Item.ID)
               Else

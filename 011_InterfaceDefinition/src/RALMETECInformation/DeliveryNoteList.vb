@@ -1,4 +1,5 @@
 Imports System.Xml
+Imports InterfaceDefinition.InterfaceFunctions
 
 Namespace RALMETECInformation
     ''' <summary>
