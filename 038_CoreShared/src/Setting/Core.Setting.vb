@@ -4,7 +4,6 @@ Imports Core.[Shared].Setting
 
 #End Region
 
-Namespace Setting
 Public Class Service
 
 
@@ -31,4 +30,3 @@ Public Class Service
     End Sub
 
 End Class
-End Namespace

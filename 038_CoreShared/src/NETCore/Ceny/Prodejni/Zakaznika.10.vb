@@ -10,29 +10,6 @@ Partial Public Class Zakaznika
 
 #Region "Akcni ceny produktu"
 
-    Public Shared WriteOnly Property PrevzitSlevyRidicihoDodavatele_Dodatecne(ByVal IDDodavatel As Integer) As StanoveniDodatecneSlevy
-                    Set(ByVal value As StanoveniDodatecneSlevy)
-                        Try
-                            ' Only the two listed values change TvorbaCen_DeditSlevy: 0 for
-                            ' SlevaProdavanehoProduktu and 1 for SlevaRidicihoProduktu. Any other
-                            ' value leaves the contact as it is.
-                            Select Case value
-                                Case StanoveniDodatecneSlevy.SlevaProdavanehoProduktu
-                                    Dim com As New SqlClient.SqlCommand("UPDATE SYSTEM_Kontakty SET TvorbaCen_DeditSlevy=0 WHERE ID=" & IDDodavatel, Database.Connection)
-                                    com.ExecuteNonQuery()
-                                    Database.Close(com)
-                                Case StanoveniDodatecneSlevy.SlevaRidicihoProduktu
-                                    Dim com As New SqlClient.SqlCommand("UPDATE SYSTEM_Kontakty SET TvorbaCen_DeditSlevy=1 WHERE ID=" & IDDodavatel, Database.Connection)
-                                    com.ExecuteNonQuery()
-                                    Database.Close(com)
-                            End Select
-                        Catch ex As Exception
-                            ' Errors are passed to ErrorHandler and not rethrown, so the caller is
-                            ' not told when the update fails.
-                            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
-                        End Try
-                    End Set
-    End Property
 
 
     ''' <summary>

@@ -675,7 +675,7 @@ Namespace NETCore.Ceny.Prodejni
             End Set
         End Property
 
-        Public Shared ReadOnly Property PrevzitSlevyRidicihoDodavatele_Dodatecne(ByVal IDDodavatel As Integer) As StanoveniDodatecneSlevy
+        Public Shared Property PrevzitSlevyRidicihoDodavatele_Dodatecne(ByVal IDDodavatel As Integer) As StanoveniDodatecneSlevy
             Get
                 'pokud je 0 => slevy a ceny dědí od prodávaného produktu (původní logika NES)
                 'pokud je 1 => slevy a ceny dědí od ridicího dodavatele (ma přednost výchozí produkt, pak klíčový produkt (provizního dodavatela), pak podskupina, pak hlavní skupina
@@ -692,6 +692,27 @@ Namespace NETCore.Ceny.Prodejni
                 Database.Close(SQL)
                 Return result
             End Get
+                    Set(ByVal value As StanoveniDodatecneSlevy)
+                        Try
+                            ' Only the two listed values change TvorbaCen_DeditSlevy: 0 for
+                            ' SlevaProdavanehoProduktu and 1 for SlevaRidicihoProduktu. Any other
+                            ' value leaves the contact as it is.
+                            Select Case value
+                                Case StanoveniDodatecneSlevy.SlevaProdavanehoProduktu
+                                    Dim com As New SqlClient.SqlCommand("UPDATE SYSTEM_Kontakty SET TvorbaCen_DeditSlevy=0 WHERE ID=" & IDDodavatel, Database.Connection)
+                                    com.ExecuteNonQuery()
+                                    Database.Close(com)
+                                Case StanoveniDodatecneSlevy.SlevaRidicihoProduktu
+                                    Dim com As New SqlClient.SqlCommand("UPDATE SYSTEM_Kontakty SET TvorbaCen_DeditSlevy=1 WHERE ID=" & IDDodavatel, Database.Connection)
+                                    com.ExecuteNonQuery()
+                                    Database.Close(com)
+                            End Select
+                        Catch ex As Exception
+                            ' Errors are passed to ErrorHandler and not rethrown, so the caller is
+                            ' not told when the update fails.
+                            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+                        End Try
+                    End Set
         End Property
 
     End Class
