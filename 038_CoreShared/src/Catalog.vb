@@ -55,13 +55,13 @@ Public Class Catalog
         ' Wildcards are added for LIKE. Exact adds none, but any % or _ already in Kod still acts
         ' as a wildcard.
         Select Case Rezim
-            Case InterfaceDefinition.Enums.SearchModeTextPosition.Start
+            Case InterfaceDefinition.Enums.SearchModeTextPosition.StartsWith
                 Kod = Kod & "%"
-            Case InterfaceDefinition.Enums.SearchModeTextPosition.Middle
+            Case InterfaceDefinition.Enums.SearchModeTextPosition.Contains
                 Kod = "%" & Kod & "%"
-            Case InterfaceDefinition.Enums.SearchModeTextPosition.End
+            Case InterfaceDefinition.Enums.SearchModeTextPosition.EndsWith
                 Kod = "%" & Kod
-            Case InterfaceDefinition.Enums.SearchModeTextPosition.Exact
+            Case InterfaceDefinition.Enums.SearchModeTextPosition.Equals
                 Kod = Kod
         End Select
 
@@ -139,7 +139,7 @@ Public Class Catalog
                                   & " Basket "
                 SQLText &= "      ON Basket.ID_Skupina=Skupiny.ID "
 
-            Case InterfaceDefinition.Enums.CatalogSearchLocation.ProductName
+            Case InterfaceDefinition.Enums.CatalogSearchLocation.Name
 
                 SQLText &= "SELECT    Skupiny.ID as ID_Skupina, "
                 SQLText &= "          Skupiny.Kod_Zbozi  as KodSkupiny, Skupiny.Kod_OE  as Kod_OE, "
@@ -280,8 +280,8 @@ Public Class Catalog
                                                           Val(dr("IDDPH") & ""),
                                                           cSysnum(dr("DPHSazba") & ""),
                                                           cSysnum(dr("BasketMJ") & ""),
-                                                          InterfaceDefinition.RALMETEC.CatalogItem.ItemStateInfoOptions.All,
-                                                          InterfaceDefinition.RALMETEC.CatalogItem.ItemReturnInfoOptions.All,
+                                                          InterfaceDefinition.RALMETEC.CatalogItem.ItemStateInfoOptions._NA,
+                                                          InterfaceDefinition.RALMETEC.CatalogItem.ItemReturnInfoOptions._Default,
                                                           1.0)
             ' isnull turns a missing MinOrderMJ into 0, and 0 is read as a minimum order of 1.
             Itm.MinimumOrderSize = IIf(dr("MinOrderMJ") = New Double(), 1, dr("MinOrderMJ"))
@@ -289,7 +289,7 @@ Public Class Catalog
             Itm.HasSystemParts = dr("SystemParts") > 0
             Itm.KodOE = dr("Kod_OE") & String.Empty
 
-            Dim WebItm As New InterfaceDefinition.RALMETEC.WebCatalogItem(Itm, InterfaceDefinition.RALMETEC.WebCatalogItem.WebCatalogItemSourceType.Skupina)
+            Dim WebItm As New InterfaceDefinition.RALMETEC.WebCatalogItem(Itm, InterfaceDefinition.RALMETEC.WebCatalogItem.WebCatalogItemSourceType.System)
 
             ' The stock figures are filled after WebItm wraps Itm, and they are read through Itm.
             Itm.StavySkladu.Sklad_Hlavni_Dispozice = cSysnum(dr("MJ_FIFO_Hlavni") & "")

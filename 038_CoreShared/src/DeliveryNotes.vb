@@ -95,7 +95,7 @@ Public Class DeliveryNotes
                     Dim CurrencyBasisCode As String = String.Empty
 
                     If CurrencyIDInternal <= 0 Then
-                        CurrencyBasisCode = WorldRegions.Currency.g.Zkratka
+                        CurrencyBasisCode = WorldRegions.Currency.MainCurrency.Zkratka
                     Else
                         CurrencyBasisCode = WorldRegions.Currency.Currency(CurrencyIDInternal).Zkratka
                     End If
@@ -105,7 +105,7 @@ Public Class DeliveryNotes
                     Dim CurrencyIDInternalForeign As Integer = Val(Reader("ID_Mena_Cizi") & String.Empty)
                     Dim CurrencyForeignCode As String = String.Empty
                     If CurrencyIDInternalForeign <= 0 Then
-                        CurrencyForeignCode = WorldRegions.Currency.g.Zkratka
+                        CurrencyForeignCode = WorldRegions.Currency.MainCurrency.Zkratka
                     Else
                         CurrencyForeignCode = WorldRegions.Currency.Currency(CurrencyIDInternalForeign).Zkratka
                     End If
@@ -258,7 +258,7 @@ Public Class DeliveryNotes
                     Dim CurrencyBasisCode As String = String.Empty
 
                     If CurrencyIDInternal <= 0 Then
-                        CurrencyBasisCode = WorldRegions.Currency.g.Zkratka
+                        CurrencyBasisCode = WorldRegions.Currency.MainCurrency.Zkratka
                     Else
                         CurrencyBasisCode = WorldRegions.Currency.Currency(CurrencyIDInternal).Zkratka
                     End If
@@ -266,7 +266,7 @@ Public Class DeliveryNotes
                     Dim CurrencyIDInternalForeign As Integer = Val(Reader("ID_Mena_Cizi") & String.Empty)
                     Dim CurrencyForeignCode As String = String.Empty
                     If CurrencyIDInternalForeign <= 0 Then
-                        CurrencyForeignCode = WorldRegions.Currency.g.Zkratka
+                        CurrencyForeignCode = WorldRegions.Currency.MainCurrency.Zkratka
                     Else
                         CurrencyForeignCode = WorldRegions.Currency.Currency(CurrencyIDInternalForeign).Zkratka
                     End If
@@ -558,8 +558,8 @@ Public Class DeliveryNotes
                                                                                   Reader("DeliveryAddress3"),
                                                                                   Reader("DeliveryAddress4"),
                                                                                   Reader("DateCreated"),
-                                                                                  WorldRegions.Currency.g.Zkratka,
-                                                                                  WorldRegions.Currency.g.Zkratka,
+                                                                                  WorldRegions.Currency.MainCurrency.Zkratka,
+                                                                                  WorldRegions.Currency.MainCurrency.Zkratka,
                                                                                   Reader("TransportType"),
                                                                                   Database.cSysnum(Reader("Value")),
                                                                                   Database.cSysnum(Reader("ValueWithVAT")),

@@ -22,10 +22,10 @@ Public Class WSExchange
                 IDGroup = NETCore.Produkty.Skupina.GetIDForEDI(ItemCode, item.SupplierBrandName)
                 ' Only a positive group ID counts as found.
                 If IDGroup > 0 Then
-                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.ProductExistsInCatalog
+                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.OK
                     item.SupplierCommitedQty = NETCore.Produkty.Produkt.GetGroupStockStateByGroup(IDGroup)
                 Else
-                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.ProductDontExistsInCatalog
+                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.NotFound
                 End If
 
             Next
@@ -66,15 +66,15 @@ Public Class WSExchange
                 ' This check comes first, so a group with no supplier is reported as not in
                 ' catalogue even when its ID is positive.
                 If Catalog.GetSuppliersCount(IDGroup) < 1 Then
-                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.ProductDontExistsInCatalog
+                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.NotFound
                 ElseIf IDGroup > 0 Then
-                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.ProductExistsInCatalog
+                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.OK
                     ' The same warehouse ID with the flag False fills the Main figure, and with
                     ' True the Others figure.
                     item.SupplierCommitedQtyMain = NETCore.Produkty.Produkt.GetGroupStockStateByGroupAndStock(IDGroup, SupplierID, False)
                     item.SupplierCommitedQtyOthers = NETCore.Produkty.Produkt.GetGroupStockStateByGroupAndStock(IDGroup, SupplierID, True)
                 Else
-                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.ProductDontExistsInCatalog
+                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.NotFound
                 End If
             Next
 
@@ -119,9 +119,9 @@ Public Class WSExchange
                 SupplierID = Partneri.Partner.IDSklad(CustomerID)
 
                 If Catalog.GetSuppliersCount(IDGroup) < 1 Then
-                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.ProductDontExistsInCatalog
+                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.NotFound
                 ElseIf IDGroup > 0 Then
-                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.ProductExistsInCatalog
+                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.OK
                     item.SupplierCommitedQtyMain = NETCore.Produkty.Produkt.GetGroupStockStateByGroupAndStock(IDGroup, SupplierID, False)
                     item.SupplierCommitedQtyOthers = NETCore.Produkty.Produkt.GetGroupStockStateByGroupAndStock(IDGroup, SupplierID, True)
                     If item.SupplierCommitedQtyMain < 0 Then
@@ -153,7 +153,7 @@ Public Class WSExchange
                     item.CustomerOwnUnitPrice = cnsp.Item(1).CenaProdejniCizi
                     item.CustomerCurrency = CustomerCurrency
                 Else
-                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.ProductDontExistsInCatalog
+                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem2.ItemStates.NotFound
                 End If
             Next
 
@@ -206,7 +206,7 @@ Public Class WSExchange
             ' followed by the OrderDate text. InsertItems3 writes the same value again.
             Objednavky.Odberatele.Objednavka.DistributedInfo(IDOrder) = ItemsToOrder.OrderName & "|" & ItemsToOrder.OrderGroup & "|" & ItemsToOrder.OrderDate
 
-            Dim OrderTyp As InterfaceDefinition.Enums.DruhObjednavky = InterfaceDefinition.Enums.DruhObjednavky.Normalni
+            Dim OrderTyp As InterfaceDefinition.Enums.DruhObjednavky = InterfaceDefinition.Enums.DruhObjednavky.Bezna
             Dim OrderRequestResponseSaved As InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse3 = InsertItems3(CustomerID, CustomerIDBranch, IDOrder, OrderTyp, ItemsToOrder, SearchSimilar, SearchRemoveSpace, False, -1, True, CustomerMessage)
 
             Dim IDSupplierOrder As Integer = -1
@@ -230,7 +230,7 @@ Public Class WSExchange
 
             ' If Create already succeeded, that order stays and its ID is returned with the error
             ' status. If Create itself threw, -1 is returned.
-            Return New InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse(IDOrder, "", InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse.OrderRequestResponseStatus.ErrPesaniObjednavky, ItemsToOrder, ex.ToString)
+            Return New InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse(IDOrder, "", InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse.OrderRequestResponseStatus._Err, ItemsToOrder, ex.ToString)
 
         End Try
 
@@ -326,12 +326,12 @@ Public Class WSExchange
                     wcr = Catalog.SearchInSystem(groupValue, InterfaceDefinition.Enums.SearchModeTextPosition.NA, InterfaceDefinition.Enums.CatalogSearchLocation.NA, True, item.SupplierBrandName, ssv, CustomerID, CustomerIDBranch)
 
                     If IsNothing(wcr) Then
-                        item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.ProductDontExistsInCatalog
+                        item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.NotFound
                     Else
                         ' Both no hit and several hits count as not in catalogue. Only an exact
                         ' single hit goes into the basket.
                         If wcr.Count <> 1 Then
-                            item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.ProductDontExistsInCatalog
+                            item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.NotFound
                         Else
 
                             wcr = Catalog.WebCatalogResultToWebCatalogResultWithDetails(wcr, ssv, CustomerID, CustomerIDBranch, SkladID, True)
@@ -346,7 +346,7 @@ Public Class WSExchange
                             Basket.BasketAddItem(SessionID, CustomerID, CustomerIDBranch, itm, item.Qty, "", SkladID, item.CustomerItemID)
 
                             ItemCnt = ItemCnt + 1
-                            item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.ProductExistsInCatalog
+                            item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.OK
                             ' The committed quantity is the requested quantity at this point. Only
                             ' the intraday case later replaces it with what was placed.
                             item.SupplierCommitedQty = item.Qty
@@ -354,7 +354,7 @@ Public Class WSExchange
                         End If
                     End If
                 Else
-                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.ProductDontExistsInCatalog
+                    item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.NotFound
                 End If
             Next
             ' The reload returns rows with the stock figures and prices used for the split below.
@@ -448,7 +448,7 @@ Public Class WSExchange
 
                                 ' Intraday orders are spread across the intraday segments in three
                                 ' passes of loosening limits.
-                                Case InterfaceDefinition.Enums.DruhObjednavky.Intraday, InterfaceDefinition.Enums.DruhObjednavky.IntradayPodrizena
+                                Case InterfaceDefinition.Enums.DruhObjednavky.Intradenni, InterfaceDefinition.Enums.DruhObjednavky.IntradayPodrizena
                                     Dim qt As Double = 0
                                     Dim [rem] As Double = .Mnozstvi, ido As Integer = -1
                                     Dim sli As Integer = -1
@@ -1092,13 +1092,13 @@ LabelNeverExecuteExpedicnichPolozek:
                 SupplierOrders.Add(New InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.SupplierOrder3(IDOrderRes, CisloRes))
             Next
 
-            Return New InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse3(SupplierOrders, InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse3.OrderRequestResponseStatus.OK, o, "")
+            Return New InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse3(SupplierOrders, InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse3.OrderRequestResponseStatus._Created, o, "")
 
         Catch ex As Exception
 
             ' Orders, order items and basket links written before the failure stay in place.
             ' SupplierOrders is Nothing on this path, and InsertOrder handles that.
-            Return New InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse3(Nothing, InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse3.OrderRequestResponseStatus.ErrPesaniObjednavky, o, ex.ToString)
+            Return New InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse3(Nothing, InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse3.OrderRequestResponseStatus._Err, o, ex.ToString)
 
         End Try
 

@@ -63,6 +63,8 @@ Namespace Enums
         INTERFACE_MemoDeleted = 100002
         ' Monitor
         PBXExtensionRequest = 2000
+        UDRefresh = 80004
+        Portals2XF1SPageNotifyLicence = 80005
     End Enum
 
     ''' <summary>
@@ -100,6 +102,8 @@ Namespace Enums
         Karta = 3
         Hotovost = 4
         DL = 5
+        Bez = 0
+        OnLine_Uhrada = 6
     End Enum
 
     Public Enum DruhObjednavky
@@ -110,6 +114,10 @@ Namespace Enums
         Intradenni = 2
         Osobni = 5
         Vyroba = 500
+        Predzasilkova = 3
+        Prislib = 4
+        IntradayPodrizena = 7
+        Reservation = 8
     End Enum
 
     Public Enum PuvodObjednavky
@@ -176,6 +184,8 @@ Namespace Enums
         IDOrigin = 9999
         OE = 99999
         EAN = 100000
+        NA = -1
+        CustomProductNumber = 3
     End Enum
 
     Public Enum Catalog2ViewModes
@@ -276,6 +286,7 @@ Namespace Enums
         Contains = 1
         EndsWith = 2
         Equals = 3
+        NA = -1
     End Enum
 
     Public Enum IxlezaWATImportUNIType As Integer

@@ -137,6 +137,7 @@ Namespace RALMETEC
             Laximo = 8
             GeneiTop = 999 ' polozka z novehoTopSetu
             BARCODE = 1000
+            Cizi = 9 ' polozka mimo systemovy katalog; Kod_Skupiny nese kod produktu
         End Enum
 #End Region
 
@@ -272,7 +273,7 @@ Namespace RALMETEC
         ''' Alrerex always takes the TecDoc brand. Unlisted sources, Laximo included, return an
         ''' empty string.
         ''' </summary>
-        Public ReadOnly Property Brand(ByVal Type As Enums.PriorizedInformationSources) As String
+        Public ReadOnly Property Brand(Optional ByVal Type As Enums.PriorizedInformationSources = Enums.PriorizedInformationSources.SystemIfExistElseTecDoc) As String
             Get
                 Select Case iItemSourceType
                     Case WebCatalogItemSourceType.TecDoc

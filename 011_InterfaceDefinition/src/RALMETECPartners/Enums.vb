@@ -41,5 +41,7 @@ Namespace RALMETECPartners
         _NA = -1
         Cash = 1
         WireTransfer = 2
+        Credit = 3
+        NeedCreateInvoice = 4
     End Enum
 End Namespace

@@ -455,9 +455,9 @@ Public Class Partner
                 ' Only a stored 2 maps to Prevodem. Every other value, including 0 and NULL, maps
                 ' to Hotove.
                 If Val(Data("VychoziFormaUhrady") & "") = 2 Then
-                    PaymentType = InterfaceDefinition.RALMETECPartners.PartnerPaymentType.Prevodem
+                    PaymentType = InterfaceDefinition.RALMETECPartners.PartnerPaymentType.WireTransfer
                 Else
-                    PaymentType = InterfaceDefinition.RALMETECPartners.PartnerPaymentType.Hotove
+                    PaymentType = InterfaceDefinition.RALMETECPartners.PartnerPaymentType.Cash
                 End If
             End If
             Close(Data, Cmd)

@@ -6,10 +6,10 @@ Public Class UI
     ''' month outside 1-12 matches no branch and yields the enum's zero value.
     ''' </summary>
     Public Shared Function MesicToCtvrtleti(ByVal Mesic As Integer) As InterfaceDefinition.Periody.Enums.Ctvrtleti
-        If Mesic >= 1 And Mesic <= 3 Then Return InterfaceDefinition.Periody.Enums.Ctvrtleti.ctvrtleti_1
-        If Mesic >= 4 And Mesic <= 6 Then Return InterfaceDefinition.Periody.Enums.Ctvrtleti.ctvrtleti_2
-        If Mesic >= 7 And Mesic <= 9 Then Return InterfaceDefinition.Periody.Enums.Ctvrtleti.ctvrtleti_3
-        If Mesic >= 10 And Mesic <= 12 Then Return InterfaceDefinition.Periody.Enums.Ctvrtleti.ctvrtleti_4
+        If Mesic >= 1 And Mesic <= 3 Then Return InterfaceDefinition.Periody.Enums.Ctvrtleti.Q1
+        If Mesic >= 4 And Mesic <= 6 Then Return InterfaceDefinition.Periody.Enums.Ctvrtleti.Q2
+        If Mesic >= 7 And Mesic <= 9 Then Return InterfaceDefinition.Periody.Enums.Ctvrtleti.Q3
+        If Mesic >= 10 And Mesic <= 12 Then Return InterfaceDefinition.Periody.Enums.Ctvrtleti.Q4
     End Function
 
 End Class

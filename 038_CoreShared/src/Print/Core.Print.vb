@@ -52,7 +52,7 @@ Public Class Print
             Database.Close(com)
             ' The event is logged only after the row is written. If logging throws, the function
             ' returns False even though the job is already queued.
-            Events.UI.AddEvent(InterfaceDefinition.Enums.Events.Tisk)
+            Events.UI.AddEvent(InterfaceDefinition.Enums.Events.NETPRINT_DocumnetSpooled)
         Catch
             res = False
             ' Exit Function returns the Boolean default, False.

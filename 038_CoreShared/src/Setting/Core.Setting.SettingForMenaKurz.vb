@@ -34,7 +34,7 @@ Public Class SettingForMenaKurz
             Dim c As New SqlClient.SqlCommand("SELECT SET_VALUE from Z_SYSTEM_GLOBAL_SETTING with (nolock) where SET_ID=19900119", Database.Connection)
             Dim value As InterfaceDefinition.Periody.Enums.Perioda = CInt([Val](c.ExecuteScalar & ""))
             ' A zero or negative stored value falls back to Mesicni.
-            If value <= 0 Then value = InterfaceDefinition.Periody.Enums.Perioda.Mesicni
+            If value <= 0 Then value = InterfaceDefinition.Periody.Enums.Perioda.Mesic
             Database.Close(c)
             Return value
         End Get

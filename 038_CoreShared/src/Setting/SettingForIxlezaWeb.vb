@@ -177,7 +177,7 @@ Namespace Setting
 
 
         ''' <summary>
-        ''' When idType is DeliveryTimeTypes.NULL, every DELIVERY_Times row is returned; otherwise
+        ''' When idType is DeliveryTimeTypes._NA, every DELIVERY_Times row is returned; otherwise
         ''' only rows with that IDTyp. The function never throws. On any failure it returns the list
         ''' filled so far, which may be empty or partial.
         ''' </summary>
@@ -192,7 +192,7 @@ Namespace Setting
                 ' Every field is read by name below, so the column order of DELIVERY_Times does
                 ' not matter.
                 sb.AppendLine("SELECT * FROM DELIVERY_Times")
-                If idType <> InterfaceDefinition.DeliveryTerms.Enums.DeliveryTimeTypes.NULL Then
+                If idType <> InterfaceDefinition.DeliveryTerms.Enums.DeliveryTimeTypes._NA Then
                     ' Val writes the numeric value of the enum into the statement, so a member
                     ' with value 2 gives WHERE IDTyp = 2.
                     sb.AppendLine("WHERE IDTyp = " & Val(idType))

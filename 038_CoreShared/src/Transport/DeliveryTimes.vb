@@ -180,9 +180,9 @@ Public Class DeliveryTimes
             ' all cost centres (null or -1), filtered by payment type.
             sSQL.AppendLine("	ISNULL(d.HideOnEshop,0)=0 and (isnull(IDStredisko, -1) = -1 or isnull(IDStredisko, -1) = " & IDStredisko & ")")
 
-            If paymentType = RALMETECPartners.PartnerPaymentType.Prevodem Then
+            If paymentType = RALMETECPartners.PartnerPaymentType.WireTransfer Then
                 sSQL.AppendLine("	AND d.Uhrada_Prevodem=1")
-            ElseIf paymentType = RALMETECPartners.PartnerPaymentType.Hotove Then
+            ElseIf paymentType = RALMETECPartners.PartnerPaymentType.Cash Then
                 sSQL.AppendLine("	AND d.Uhrada_Hotove=1")
             End If
 
@@ -194,9 +194,9 @@ Public Class DeliveryTimes
 
             ' Second half: hidden groups appear only through an exception row for this partner.
             ' When no payment type matches, the subquery has no payment or cost-centre filter.
-            If paymentType = RALMETECPartners.PartnerPaymentType.Prevodem Then
+            If paymentType = RALMETECPartners.PartnerPaymentType.WireTransfer Then
                 sSQL.AppendLine("    (SELECT * FROM DOPRAVA_CIS_SkupinyDoprav WHERE Uhrada_Prevodem=1 and ISNULL(HideOnEshop,0)=1 and (isnull(IDStredisko, -1) = -1 or isnull(IDStredisko, -1) = " & IDStredisko & ")) d")
-            ElseIf paymentType = RALMETECPartners.PartnerPaymentType.Hotove Then
+            ElseIf paymentType = RALMETECPartners.PartnerPaymentType.Cash Then
                 sSQL.AppendLine("    (SELECT * FROM DOPRAVA_CIS_SkupinyDoprav WHERE Uhrada_Hotove=1 and ISNULL(HideOnEshop,0)=1 and (isnull(IDStredisko, -1) = -1 or isnull(IDStredisko, -1) = " & IDStredisko & ")) d")
             Else
                 sSQL.AppendLine("    (SELECT * FROM DOPRAVA_CIS_SkupinyDoprav WHERE ISNULL(HideOnEshop,0)=1) d")

@@ -184,7 +184,7 @@ Public Class ExchangeRates
                 ' The home currency always gets 1 with Divide False, whatever RateDivide says, and
                 ' needs no rate rows. This check runs after the alternative query, so a configured
                 ' alternative set is consulted first.
-                If IDCurrency = Currency.g.ID Then
+                If IDCurrency = Currency.MainCurrency.ID Then
                     ExRate = New ExchnageRate(False, False)
                     ExRate.exRate = 1
                     ExRate.exRateBuy = 1
@@ -629,7 +629,7 @@ No_Rate:
 
                 ' Same home-currency and permanent-customer shortcuts as the main lookup, checked
                 ' only after the set's period type has been read.
-                If IDCurrency = Currency.g.ID Then
+                If IDCurrency = Currency.MainCurrency.ID Then
                     ExRate = New ExchnageRate(False, False)
                     ExRate.exRate = 1
                     ExRate.exRateBuy = 1

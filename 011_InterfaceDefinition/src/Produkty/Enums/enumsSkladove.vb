@@ -8,6 +8,8 @@ Namespace Produkty.Enums
         Sluzba = 2
         PodporaProdeje = 3
         Vyrobek = 4
+        OznaceniProduktu = 5
+        Produkt_Zbozi_Netiskne = 6
     End Enum
 
     Public Enum UrovenSkladu
@@ -17,6 +19,7 @@ Namespace Produkty.Enums
         Sortiment = 3
         Nazev = 4
         Vyrobce = 5
+        [Global] = -1 ' pravidlo pro vsechny skupiny (ID_Skupina=-1)
     End Enum
 
     Public Enum ZpusobRizeniCeny

@@ -377,8 +377,8 @@ Namespace NETCore.Marketing
                         ' with and is not verified.
                         Select Case specItem.Eval
                             'Kumulativne
-                            Case SpecItemEvaluationTypes.Cumulative
-                                specItem.PartnerStatus = SpecItemReservationStatus.Unknown
+                            Case SpecItemEvaluationTypes.ActionRange
+                                specItem.PartnerStatus = SpecItemReservationStatus.Nenastaveno
                                 For Each cerpani As ActionSpecUsed In lstUsed
                                     ' No break: every matching record is applied in turn, so the
                                     ' last one in lstUsed decides the status. That list comes from
@@ -387,50 +387,50 @@ Namespace NETCore.Marketing
                                     If cerpani.IDAkceSpec = specItem.ID And cerpani.IDPartner = IDPartner Then
                                         If cerpani.DocasnyZaznam Then
                                             If cerpani.Prijato Then
-                                                specItem.PartnerStatus = SpecItemReservationStatus.Yes
+                                                specItem.PartnerStatus = SpecItemReservationStatus.Akceptovano
                                             ElseIf cerpani.Odmitnuto Then
-                                                specItem.PartnerStatus = SpecItemReservationStatus.No
+                                                specItem.PartnerStatus = SpecItemReservationStatus.Odmitnuto
                                             End If
-                                        Else : specItem.PartnerStatus = SpecItemReservationStatus.ZaznamUdelan
+                                        Else : specItem.PartnerStatus = SpecItemReservationStatus.JizCerpano
                                         End If
                                     End If
                                 Next
                                 'Kontrola podminek
-                                If specItem.PartnerStatus <> SpecItemReservationStatus.ZaznamUdelan Then
+                                If specItem.PartnerStatus <> SpecItemReservationStatus.JizCerpano Then
                                     ' A failed check overrides Yes or No, so an accepted item
                                     ' whose conditions no longer hold does not produce bonus
                                     ' items.
                                     If Not VerifySpecialItems(IDPartner, IDSklad, akce, specItem) Then
-                                        specItem.PartnerStatus = SpecItemReservationStatus.PodminkyNeSplneny
+                                        specItem.PartnerStatus = SpecItemReservationStatus.Nesplneno
                                     End If
                                 End If
                                 'Denne
-                            Case SpecItemEvaluationTypes.Daily
-                                specItem.PartnerStatus = SpecItemReservationStatus.Unknown
+                            Case SpecItemEvaluationTypes.OneDay
+                                specItem.PartnerStatus = SpecItemReservationStatus.Nenastaveno
                                 For Each cerpani As ActionSpecUsed In lstUsed
                                     ' Only records inserted today count, so a Daily item starts
                                     ' again as Unknown each calendar day.
                                     If cerpani.IDAkceSpec = specItem.ID And cerpani.IDPartner = IDPartner And cerpani.Vlozeno.Date = Date.Now.Date Then
                                         If cerpani.DocasnyZaznam Then
                                             If cerpani.Prijato Then
-                                                specItem.PartnerStatus = SpecItemReservationStatus.Yes
+                                                specItem.PartnerStatus = SpecItemReservationStatus.Akceptovano
                                             ElseIf cerpani.Odmitnuto Then
-                                                specItem.PartnerStatus = SpecItemReservationStatus.No
+                                                specItem.PartnerStatus = SpecItemReservationStatus.Odmitnuto
                                             End If
-                                        Else : specItem.PartnerStatus = SpecItemReservationStatus.ZaznamUdelan
+                                        Else : specItem.PartnerStatus = SpecItemReservationStatus.JizCerpano
                                         End If
                                     End If
                                 Next
                                 'Kontrola podminek
-                                If specItem.PartnerStatus <> SpecItemReservationStatus.ZaznamUdelan Then
+                                If specItem.PartnerStatus <> SpecItemReservationStatus.JizCerpano Then
                                     If Not VerifySpecialItems(IDPartner, IDSklad, akce, specItem) Then
-                                        specItem.PartnerStatus = SpecItemReservationStatus.PodminkyNeSplneny
+                                        specItem.PartnerStatus = SpecItemReservationStatus.Nesplneno
                                     End If
                                 End If
 
                                 'Pri objednani
-                            Case SpecItemEvaluationTypes.Order
-                                specItem.PartnerStatus = SpecItemReservationStatus.Unknown
+                            Case SpecItemEvaluationTypes.OneOrder
+                                specItem.PartnerStatus = SpecItemReservationStatus.Nenastaveno
                                 For Each cerpani As ActionSpecUsed In lstUsed
 
                                     ' Only records not yet tied to an order (IDOrder = -1) count,
@@ -440,17 +440,17 @@ Namespace NETCore.Marketing
                                     If cerpani.IDAkceSpec = specItem.ID And cerpani.IDPartner = IDPartner And cerpani.IDOrder = -1 Then
                                         If cerpani.DocasnyZaznam Then
                                             If cerpani.Prijato Then
-                                                specItem.PartnerStatus = SpecItemReservationStatus.Yes
+                                                specItem.PartnerStatus = SpecItemReservationStatus.Akceptovano
                                             ElseIf cerpani.Odmitnuto Then
-                                                specItem.PartnerStatus = SpecItemReservationStatus.No
+                                                specItem.PartnerStatus = SpecItemReservationStatus.Odmitnuto
                                             End If
                                         End If
                                     End If
                                 Next
                                 'Kontrola podminek
-                                If specItem.PartnerStatus <> SpecItemReservationStatus.ZaznamUdelan Then
+                                If specItem.PartnerStatus <> SpecItemReservationStatus.JizCerpano Then
                                     If Not VerifySpecialItems(IDPartner, IDSklad, akce, specItem) Then
-                                        specItem.PartnerStatus = SpecItemReservationStatus.PodminkyNeSplneny
+                                        specItem.PartnerStatus = SpecItemReservationStatus.Nesplneno
                                     End If
                                 End If
 
@@ -471,7 +471,7 @@ Namespace NETCore.Marketing
                         ' ZaznamUdelan items are left out. An action with no remaining items is
                         ' not added at all. BonusItems and Conditions are assigned, not copied, so
                         ' they are the same collections as in lstSource.
-                        If specItem.PartnerStatus <> SpecItemReservationStatus.ZaznamUdelan Then
+                        If specItem.PartnerStatus <> SpecItemReservationStatus.JizCerpano Then
 
                             addAct = True
                             Dim specNew As New ActionSpecItem(specItem.ID, specItem.IDAkce, specItem.Name, specItem.Description, specItem.Eval, specItem.PartnerMustConfirm, specItem.HideConditions)
@@ -512,8 +512,8 @@ Namespace NETCore.Marketing
                 Dim lst As SortedList(Of Integer, Action) = GetAvailableSpecItems(IDPartner, IDSklad)
                 For Each akce As Action In lst.Values
                     For Each itm As ActionSpecItem In akce.SpecItems.Values
-                        If itm.PartnerStatus <> SpecItemReservationStatus.PodminkyNeSplneny Then
-                            If itm.PartnerMustConfirm And itm.PartnerStatus = SpecItemReservationStatus.Unknown Then
+                        If itm.PartnerStatus <> SpecItemReservationStatus.Nesplneno Then
+                            If itm.PartnerMustConfirm And itm.PartnerStatus = SpecItemReservationStatus.Nenastaveno Then
                                 cnt += 1
                             End If
                         End If
@@ -541,7 +541,7 @@ Namespace NETCore.Marketing
             Try
                 Dim sb As New StringBuilder
                 Select Case Eval
-                    Case SpecItemEvaluationTypes.Order
+                    Case SpecItemEvaluationTypes.OneOrder
 
                         ' Each evaluation type keeps its own key for the usage record. Order looks
                         ' up partner, action, spec and order. Daily looks up partner, action, spec
@@ -552,40 +552,40 @@ Namespace NETCore.Marketing
                         ' Only 1 or 0 is ever spliced into the text, taken from the enum
                         ' comparison and the Boolean. Any status other than Yes or No writes 0 to
                         ' both prijato and odmitnuto.
-                        sb.AppendLine("	" & "update sklad_produkty_akce_spec_cerpani set id_order=@IDOrder, prijato=" & IIf(Status = SpecItemReservationStatus.Yes, "1", "0") & ", odmitnuto=" & IIf(Status = SpecItemReservationStatus.No, "1", "0") & ", docasnyzaznam=" & IIf(DocasnyZazam, "1", "0") & ", vlozeno=GETDATE() where id_partner=@IDPartner and id_akce=@IDAkce and id_spec=@IDSpec")
+                        sb.AppendLine("	" & "update sklad_produkty_akce_spec_cerpani set id_order=@IDOrder, prijato=" & IIf(Status = SpecItemReservationStatus.Akceptovano, "1", "0") & ", odmitnuto=" & IIf(Status = SpecItemReservationStatus.Odmitnuto, "1", "0") & ", docasnyzaznam=" & IIf(DocasnyZazam, "1", "0") & ", vlozeno=GETDATE() where id_partner=@IDPartner and id_akce=@IDAkce and id_spec=@IDSpec")
                         sb.AppendLine("end")
                         sb.AppendLine("else")
                         sb.AppendLine("begin")
                         sb.AppendLine("	insert into sklad_produkty_akce_spec_cerpani (id_partner, id_akce, id_spec, id_order, prijato, odmitnuto, docasnyzaznam)")
-                        sb.AppendLine("	values(@IDPartner, @IDAkce, @IDSpec, @IDOrder, " & IIf(Status = SpecItemReservationStatus.Yes, "1", "0") & ", " & IIf(Status = SpecItemReservationStatus.No, "1", "0") & ", " & IIf(DocasnyZazam, "1", "0") & ")")
+                        sb.AppendLine("	values(@IDPartner, @IDAkce, @IDSpec, @IDOrder, " & IIf(Status = SpecItemReservationStatus.Akceptovano, "1", "0") & ", " & IIf(Status = SpecItemReservationStatus.Odmitnuto, "1", "0") & ", " & IIf(DocasnyZazam, "1", "0") & ")")
                         sb.AppendLine("end")
 
 
-                    Case SpecItemEvaluationTypes.Daily
+                    Case SpecItemEvaluationTypes.OneDay
 
                         ' Two rows for the same partner, action and spec on different days are
                         ' separate records. Only today's row is updated.
                         sb.AppendLine("if exists(select * from sklad_produkty_akce_spec_cerpani where id_partner=@IDPartner and id_akce=@IDAkce and id_spec=@IDSpec and CAST (CONVERT(varchar,vlozeno,112) as INT) = CAST (CONVERT(varchar,GETDATE(),112) as INT))")
                         sb.AppendLine("begin")
-                        sb.AppendLine("	" & "update sklad_produkty_akce_spec_cerpani set id_order=@IDOrder, prijato=" & IIf(Status = SpecItemReservationStatus.Yes, "1", "0") & ", odmitnuto=" & IIf(Status = SpecItemReservationStatus.No, "1", "0") & ", docasnyzaznam=" & IIf(DocasnyZazam, "1", "0") & ", vlozeno=GETDATE() where id_partner=@IDPartner and id_akce=@IDAkce and id_spec=@IDSpec and CAST (CONVERT(varchar,vlozeno,112) as INT) = CAST (CONVERT(varchar,GETDATE(),112) as INT)")
+                        sb.AppendLine("	" & "update sklad_produkty_akce_spec_cerpani set id_order=@IDOrder, prijato=" & IIf(Status = SpecItemReservationStatus.Akceptovano, "1", "0") & ", odmitnuto=" & IIf(Status = SpecItemReservationStatus.Odmitnuto, "1", "0") & ", docasnyzaznam=" & IIf(DocasnyZazam, "1", "0") & ", vlozeno=GETDATE() where id_partner=@IDPartner and id_akce=@IDAkce and id_spec=@IDSpec and CAST (CONVERT(varchar,vlozeno,112) as INT) = CAST (CONVERT(varchar,GETDATE(),112) as INT)")
                         sb.AppendLine("end")
                         sb.AppendLine("else")
                         sb.AppendLine("begin")
                         sb.AppendLine("	insert into sklad_produkty_akce_spec_cerpani (id_partner, id_akce, id_spec, id_order, prijato, odmitnuto, docasnyzaznam)")
-                        sb.AppendLine("	values(@IDPartner, @IDAkce, @IDSpec, @IDOrder, " & IIf(Status = SpecItemReservationStatus.Yes, "1", "0") & ", " & IIf(Status = SpecItemReservationStatus.No, "1", "0") & ", " & IIf(DocasnyZazam, "1", "0") & ")")
+                        sb.AppendLine("	values(@IDPartner, @IDAkce, @IDSpec, @IDOrder, " & IIf(Status = SpecItemReservationStatus.Akceptovano, "1", "0") & ", " & IIf(Status = SpecItemReservationStatus.Odmitnuto, "1", "0") & ", " & IIf(DocasnyZazam, "1", "0") & ")")
                         sb.AppendLine("end")
 
-                    Case SpecItemEvaluationTypes.Cumulative
+                    Case SpecItemEvaluationTypes.ActionRange
 
                         sb.AppendLine("if exists(select * from sklad_produkty_akce_spec_cerpani where id_partner=@IDPartner and id_akce=@IDAkce and id_spec=@IDSpec)")
                         sb.AppendLine("begin")
                         ' The Cumulative update leaves id_order unchanged.
-                        sb.AppendLine("	" & "update sklad_produkty_akce_spec_cerpani set prijato=" & IIf(Status = SpecItemReservationStatus.Yes, "1", "0") & ", odmitnuto=" & IIf(Status = SpecItemReservationStatus.No, "1", "0") & ", docasnyzaznam=" & IIf(DocasnyZazam, "1", "0") & ", vlozeno=GETDATE() where id_partner=@IDPartner and id_akce=@IDAkce and id_spec=@IDSpec")
+                        sb.AppendLine("	" & "update sklad_produkty_akce_spec_cerpani set prijato=" & IIf(Status = SpecItemReservationStatus.Akceptovano, "1", "0") & ", odmitnuto=" & IIf(Status = SpecItemReservationStatus.Odmitnuto, "1", "0") & ", docasnyzaznam=" & IIf(DocasnyZazam, "1", "0") & ", vlozeno=GETDATE() where id_partner=@IDPartner and id_akce=@IDAkce and id_spec=@IDSpec")
                         sb.AppendLine("end")
                         sb.AppendLine("else")
                         sb.AppendLine("begin")
                         sb.AppendLine("	insert into sklad_produkty_akce_spec_cerpani (id_partner, id_akce, id_spec, id_order, prijato, odmitnuto, docasnyzaznam)")
-                        sb.AppendLine("	values(@IDPartner, @IDAkce, @IDSpec, @IDOrder, " & IIf(Status = SpecItemReservationStatus.Yes, "1", "0") & ", " & IIf(Status = SpecItemReservationStatus.No, "1", "0") & ", " & IIf(DocasnyZazam, "1", "0") & ")")
+                        sb.AppendLine("	values(@IDPartner, @IDAkce, @IDSpec, @IDOrder, " & IIf(Status = SpecItemReservationStatus.Akceptovano, "1", "0") & ", " & IIf(Status = SpecItemReservationStatus.Odmitnuto, "1", "0") & ", " & IIf(DocasnyZazam, "1", "0") & ")")
                         sb.AppendLine("end")
 
                 End Select
@@ -620,7 +620,7 @@ Namespace NETCore.Marketing
         Private Shared Function VerifySpecialItems(IDPartner As Integer, IDSklad As Integer, akce As Action, specItem As ActionSpecItem) As Boolean
             Try
                 Select Case specItem.Eval
-                    Case SpecItemEvaluationTypes.Order
+                    Case SpecItemEvaluationTypes.OneOrder
 
                         Dim rv As Boolean = True
 
@@ -703,7 +703,7 @@ Namespace NETCore.Marketing
                         Return rv
 
 
-                    Case SpecItemEvaluationTypes.Daily
+                    Case SpecItemEvaluationTypes.OneDay
 
                         Dim rv As Boolean = True
 
@@ -824,7 +824,7 @@ Namespace NETCore.Marketing
 
                         Return rv
 
-                    Case SpecItemEvaluationTypes.Cumulative
+                    Case SpecItemEvaluationTypes.ActionRange
 
                         Dim rv As Boolean = True
 
@@ -977,7 +977,7 @@ Namespace NETCore.Marketing
                     For Each specItm As ActionSpecItem In akce.SpecItems.Values
                         ' Only spec items the partner accepted (Yes) add bonus rows. Items whose
                         ' conditions failed were already moved off Yes by GetAvailableSpecItems.
-                        If specItm.PartnerStatus = SpecItemReservationStatus.Yes Then
+                        If specItm.PartnerStatus = SpecItemReservationStatus.Akceptovano Then
                             For Each bonusItm As ActionSpecItemBonusItem In specItm.BonusItems.Values
 
                                 Dim bItem As RALMETECBasket.BasketItem = New RALMETECBasket.BasketItem

@@ -189,7 +189,7 @@ Namespace NETCore.Produkty
         If Val(Reader("ID_Typ") & "") = ChainedItemType.Service Then
           tmpItem = New ChainedItem(Val(Reader("ID_Produkt_Vazany") & ""), Enums.TypKarty.Sluzba)
         ElseIf Val(Reader("ID_Typ") & "") = ChainedItemType.Goods Then
-          tmpItem = New ChainedItem(Val(Reader("ID_Produkt_Vazany") & ""), Enums.TypKarty.Zbozi)
+          tmpItem = New ChainedItem(Val(Reader("ID_Produkt_Vazany") & ""), Enums.TypKarty.Produkt)
           tmpItem.Cena = Reader("Cena")
         End If
         Result.Add(tmpItem)

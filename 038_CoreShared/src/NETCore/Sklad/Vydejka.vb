@@ -374,7 +374,7 @@ Public Class Vydejka
                               "ID_Dodavatel=" & IDOdberatel & " , " & _
                               "ID_Objednatel=" & IDPrijemce & " , " & _
                               "ID_Prijemce=" & IDPrijemce & " , " & _
-                              "ID_Mena=" & Core.Shared.WorldRegions.Currency.g.ID & " , " & _
+                              "ID_Mena=" & Core.Shared.WorldRegions.Currency.MainCurrency.ID & " , " & _
                               "ID_Mena_Cizi=" & IDMenaOdberatele & " , " & _
                               "Kurz=" & Database.cSQLnum(KurzOdberatele) & " , " & _
                               "Datum=GetDate(), " & _
@@ -464,7 +464,7 @@ Public Class Vydejka
                 Select Case Item.IDTyp
                     Case InterfaceDefinition.Produkty.Enums.TypKarty.Sluzba
                         CreateItemOther(IDVydejka, Item.IDProdukt, IDPolozka, MJPocet, False)
-                    Case InterfaceDefinition.Produkty.Enums.TypKarty.Zbozi
+                    Case InterfaceDefinition.Produkty.Enums.TypKarty.Produkt
                         Dim IDSKProduktRoot As Integer
                         Dim IDSKDodavatelRoot As Integer
                         Dim IDSKProduktChild As Integer
@@ -655,14 +655,14 @@ Public Class Vydejka
             ' Cena_MJ_Nakupni is written only for negated lines, from CenaVydejni. Optional
             ' references are added only when their ID is positive.
             Prepare = "UPDATE     DOKLADY_Polozky SET " & _
-" 				  ID_Typ=" & InterfaceDefinition.Sklad.Enums.TypPolozkyDokladu.Vydejka & ", " & _
+" 				  ID_Typ=" & Global.Core.Shared.Doklady.Enums.TypPolozky.Zbozi & ", " & _
 " 				  ID_Prijemka=" & IDVydejka & ", " & _
 " 				  ID_Doklad=" & -1 & ", " & _
 " 				  ID_Doklad_2=" & IDPolozkaZdrojStejnyPopis & ", " & _
 " 				  ID_DodaciList=" & -1 & ", " & _
 " 				  ID_Produkt=" & IDProdukt & ", " & _
 " 				  ID_SkladKarta=" & IDSkladKarta & ", " & _
-" 				  ID_DruhPohybu=" & InterfaceDefinition.Sklad.Enums.DruhPohybu.Vydej & ", " & _
+" 				  ID_DruhPohybu=" & Enums.DruhPohybu.Vydej & ", " & _
 " 				  ID_MJednotka=" & IDMJednotka & ", " & _
 " 				  ID_Vyrobek=" & IDVyrobek & ", " & _
 " 				  ID_PolozkaZdroj = " & IDParentItem & " , " & _

@@ -27,9 +27,9 @@ Public Class Objednavka
                 End If
 
                 If Val(dr.Item("TypExpedice") & "") = 0 Then
-                    clsParams.iExpediceTyp = OrderCreatingParams.TypExpedice.TiskopisSML
+                    clsParams.iExpediceTyp = OrderCreatingParams.TypExpedice.Expedice
                 Else
-                    clsParams.iExpediceTyp = OrderCreatingParams.TypExpedice.TiskopisNS
+                    clsParams.iExpediceTyp = OrderCreatingParams.TypExpedice.Predexpedice
                 End If
                 If Not (IsDBNull(dr.Item("PrintVS"))) Then
                     clsParams.iPrintOnVirtualServer = IIf(CInt(dr.Item("PrintVS")) = 0, False, True)
@@ -137,15 +137,15 @@ Public Class Objednavka
 
         If objednavkaZpusobPlatby = True And platba <> InterfaceDefinition.Enums.ObjednavkaPlatba.Bez Then
             If IDTypUhrady = InterfaceDefinition.RALMETECPartners.PartnerPaymentType.Credit Then
-                If platba = InterfaceDefinition.Enums.ObjednavkaPlatba.Kreditni_Karta Then
+                If platba = InterfaceDefinition.Enums.ObjednavkaPlatba.Karta Then
                     finalDocumentType = InterfaceDefinition.PaymentDocTypes.Invoice
                 ElseIf platba = 2 Then
                     finalDocumentType = InterfaceDefinition.PaymentDocTypes.CreditCardInvoice
                 End If
             ElseIf IDTypUhrady = InterfaceDefinition.RALMETECPartners.PartnerPaymentType.NeedCreateInvoice Then
-                If platba = InterfaceDefinition.Enums.ObjednavkaPlatba.Kreditni_Karta Then
+                If platba = InterfaceDefinition.Enums.ObjednavkaPlatba.Karta Then
                     finalDocumentType = InterfaceDefinition.PaymentDocTypes.Invoice
-                ElseIf platba = InterfaceDefinition.Enums.ObjednavkaPlatba.Hotove Then
+                ElseIf platba = InterfaceDefinition.Enums.ObjednavkaPlatba.Hotovost Then
                     finalDocumentType = InterfaceDefinition.PaymentDocTypes.Pokladni_doklad
                 ElseIf platba = 2 Then
                     finalDocumentType = InterfaceDefinition.PaymentDocTypes.CreditCardInvoice
@@ -334,7 +334,7 @@ Public Class Objednavka
             IDMena = Val(Server.ExecuteScalar & "")
             Close(Server)
 
-            If IDMena = 0 Then Return Currency.HlavniObchodniMena.ID
+            If IDMena = 0 Then Return Currency.MainCurrency.ID
             Return IDMena
         End Get
     End Property
@@ -344,7 +344,7 @@ Public Class Objednavka
             Dim Server As New IxlezaSQLCommand("SELECT ID_MenaCizi FROM OBJEDNAVKY with (nolock) WHERE ID=" & ID, Database.Connection)
             IDMenaCizi = Val(Server.ExecuteScalar & "")
             Close(Server)
-            If IDMenaCizi = 0 Then Return Currency.HlavniObchodniMena.ID
+            If IDMenaCizi = 0 Then Return Currency.MainCurrency.ID
             Return IDMenaCizi
         End Get
     End Property
@@ -354,7 +354,7 @@ Public Class Objednavka
     ByVal CenaMJPoSleveCizi As Double, ByVal CenaMJPoSleveCizi2 As Double, ByVal SlevaProcenta As Double, _
     ByVal KodPolozkyVyrobce As String, ByVal NazevPolozkyVyrobce As String, ByVal Poznamka As String, _
     DistributedOrder As Boolean, HistoryInfo As InterfaceDefinition.RALMETEC.SearchHistoryItemDescriptor, _
-    Neobjednavat As Boolean, idVozidlo As Integer, AkcniCena As Boolean, CustomerBranch As String, _
+    Neobjednavat As Boolean, Optional idVozidlo As Integer = -1, Optional AkcniCena As Boolean = False, Optional CustomerBranch As String = "", _
     Optional ByVal pausedItemIsAlowed As Boolean = False) As Integer
         Dim InsertSQL As String
         Dim Server As IxlezaSQLCommand

@@ -14,7 +14,7 @@ Namespace NETCore.Ceny.Prodejni
             Public Sub New(IDPartner As Integer, IDPrijemce As Integer)
                 ' The system default currency is captured at construction and later compared with
                 ' the partner's currency.
-                Me.IDCurrencyDefault = Currency.g.ID
+                Me.IDCurrencyDefault = Currency.MainCurrency.ID
                 Me.IDPartner = IDPartner
                 ' A receiver ID below 1 means no branch was given, so the partner itself is
                 ' treated as the branch and the second query resolves to the partner's own record.

@@ -21,10 +21,10 @@ Partial Public Class Zakaznika
             'Pri prvnim vstupu naplnime SQL pozadavek pomoci tabulkove promenne pro idecka
             Dim IDProduktRidici As Integer = -1
             Dim IDDodavatelRidici As Integer = -1
-            If ListOfProducts.Item(i).StanoveniZakladniSlevy = CatalogItemPrice.ZpusobyStanoveniZakladniSlevy.OdSkupinyEshop Then
+            If ListOfProducts.Item(i).StanoveniZakladniSlevy = CatalogItemPrice.ZpusobyStanoveniZakladniSlevy.SlevaProdavanehoProduktu Then
                 IDProduktRidici = ListOfProducts.Item(i).IDProdukt
                 IDDodavatelRidici = ListOfProducts.Item(i).IDDodavatel
-            ElseIf ListOfProducts.Item(i).StanoveniZakladniSlevy = CatalogItemPrice.ZpusobyStanoveniZakladniSlevy.OdRidicihoSkladu Then
+            ElseIf ListOfProducts.Item(i).StanoveniZakladniSlevy = CatalogItemPrice.ZpusobyStanoveniZakladniSlevy.SlevaRidicihoProduktu Then
                 IDProduktRidici = ListOfProducts.Item(i).IDProduktRidici
                 IDDodavatelRidici = ListOfProducts.Item(i).IDDodavatelRidici
             End If
@@ -140,7 +140,7 @@ Partial Public Class Zakaznika
             Dim tPrice As CatalogItemPrice = ListOfProducts.ItemByIDProdukt(drData.Item("IDProdukt"))
             ' Percentage-type items always take the domestic discount chain, whatever the
             ' currency.
-            If tPrice.TypSlevy = Enums.TypSlevy.Procento Then
+            If tPrice.TypSlevy = Enums.TypSlevy._Standardni Then
                 tPrice.RabatZakladni = drData.Item("Rabat_Procenta")
                 ' The counter price is never left below a positive sale price. For example,
                 ' counter 90 and sale 100 become counter 100 with discount 0, so the discount is

@@ -147,8 +147,8 @@ Namespace NETCore.Ceny.Prodejni
                 ' Otherwise the controlling product's id and supplier are used, so that product's
                 ' supplier rules apply.
                 ListCentralUnique &= "SELECT " & ListOfProducts(i).IDProdukt & " as IDProdukt" & ", " &
-                                     IIf(ListOfProducts(i).StanoveniDodatecneSlevy = CatalogItemPrice.ZpusobyStanoveniDodatecneSlevy.DleProduktu, ListOfProducts(i).IDProdukt, ListOfProducts(i).IDProduktRidici) & " as IDProduktRidici" & ", " &
-                                     IIf(ListOfProducts(i).StanoveniDodatecneSlevy = CatalogItemPrice.ZpusobyStanoveniDodatecneSlevy.DleProduktu, ListOfProducts(i).IDDodavatel, ListOfProducts(i).IDDodavatelRidici) & " as IDDodavatel" & ",  " &
+                                     IIf(ListOfProducts(i).StanoveniDodatecneSlevy = CatalogItemPrice.ZpusobyStanoveniDodatecneSlevy.SlevaProdavanehoProduktu, ListOfProducts(i).IDProdukt, ListOfProducts(i).IDProduktRidici) & " as IDProduktRidici" & ", " &
+                                     IIf(ListOfProducts(i).StanoveniDodatecneSlevy = CatalogItemPrice.ZpusobyStanoveniDodatecneSlevy.SlevaProdavanehoProduktu, ListOfProducts(i).IDDodavatel, ListOfProducts(i).IDDodavatelRidici) & " as IDDodavatel" & ",  " &
                                      ListOfProducts(i).ZarazeniIDNazev & " as IDNazev" & ",  " & ListOfProducts(i).ZarazeniIDSortiment & " as IDSortiment" & ",  " &
                                      ListOfProducts(i).ZarazeniIDPodskupina & " as IDPPodskupina" & ",  " & ListOfProducts(i).ZarazeniIDSkupina & " as IDPSkupina  " &
                                                     " UNION "
@@ -231,53 +231,53 @@ Namespace NETCore.Ceny.Prodejni
                "                LEFT JOIN " &
                "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,Rabat_Procenta_Min ,  ID_Dodavatel, Rabat_Eshop, ID_Skupina, EndPriceCharge " &
                "FROM SYSTEM_Kontakty_Slevy with (nolock) " &
-               "WHERE ID_Skupina_Typ=" & Enums.SlevySkupinyTyp.SkupinaNazev & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Nazev_Dodavatel " &
+               "WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Nazev & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Nazev_Dodavatel " &
                "               ON Sleva_Nazev_Dodavatel.ID_Dodavatel=ListOfProducts.IDDodavatel AND Sleva_Nazev_Dodavatel.ID_Skupina=ListOfProducts.IDNazev " &
                "               LEFT JOIN " &
                "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, Rabat_Eshop, ID_Skupina, EndPriceCharge " &
                "FROM SYSTEM_Kontakty_Slevy with (nolock) " &
-               "WHERE ID_Skupina_Typ=" & Enums.SlevySkupinyTyp.SkupinaSortiment & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Sortiment_Dodavatel " &
+               "WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Sortiment & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Sortiment_Dodavatel " &
                "               ON Sleva_Sortiment_Dodavatel.ID_Dodavatel=ListOfProducts.IDDodavatel AND Sleva_Sortiment_Dodavatel.ID_Skupina=ListOfProducts.IDSortiment " &
                "               LEFT JOIN " &
                "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, Rabat_Eshop, ID_Skupina, EndPriceCharge " &
                "FROM SYSTEM_Kontakty_Slevy with (nolock) " &
-               "WHERE ID_Skupina_Typ=" & Enums.SlevySkupinyTyp.SkupinaPodskupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Podskupina_Dodavatel " &
+               "WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaPodskupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Podskupina_Dodavatel " &
                "               ON Sleva_Podskupina_Dodavatel.ID_Dodavatel=ListOfProducts.IDDodavatel AND Sleva_Podskupina_Dodavatel.ID_Skupina=ListOfProducts.IDPPodskupina " &
                "               LEFT JOIN " &
                "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, Rabat_Eshop, ID_Skupina, EndPriceCharge " &
                "FROM SYSTEM_Kontakty_Slevy with (nolock) " &
-               "WHERE ID_Skupina_Typ=" & Enums.SlevySkupinyTyp.SkupinaProduktova & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Skupina_Dodavatel " &
+               "WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaSkupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Skupina_Dodavatel " &
                "               ON Sleva_Skupina_Dodavatel.ID_Dodavatel=ListOfProducts.IDDodavatel AND Sleva_Skupina_Dodavatel.ID_Skupina=ListOfProducts.IDPSkupina " &
                "               LEFT JOIN " &
                "               (SELECT Rabat_Procenta,Marze_Procenta, Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, Rabat_Eshop, ID_Skupina, EndPriceCharge " &
                "FROM SYSTEM_Kontakty_Slevy with (nolock) " &
-               "WHERE ID_Skupina_Typ=" & Enums.SlevySkupinyTyp.SkupinaTop & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Top_Dodavatel " &
+               "WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Global & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Top_Dodavatel " &
                "               ON Sleva_Top_Dodavatel.ID_Dodavatel=ListOfProducts.IDDodavatel AND Sleva_Top_Dodavatel.ID_Skupina=-1 " &
                "               " &
                "               LEFT JOIN " &
                "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, Rabat_Eshop, ID_Skupina, EndPriceCharge " &
                "FROM SYSTEM_Kontakty_Slevy with (nolock) " &
-               "WHERE ID_Skupina_Typ=" & Enums.SlevySkupinyTyp.SkupinaNazev & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1 AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Nazev_UNI " &
+               "WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Nazev & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1 AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Nazev_UNI " &
                "               ON Sleva_Nazev_UNI.ID_Skupina=ListOfProducts.IDNazev " &
                "               LEFT JOIN " &
                "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, Rabat_Eshop, ID_Skupina, EndPriceCharge " &
                "FROM SYSTEM_Kontakty_Slevy with (nolock) " &
-               "WHERE ID_Skupina_Typ=" & Enums.SlevySkupinyTyp.SkupinaSortiment & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1 AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Sortiment_UNI " &
+               "WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Sortiment & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1 AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Sortiment_UNI " &
                "               ON Sleva_Sortiment_UNI.ID_Skupina=ListOfProducts.IDSortiment " &
                "               LEFT JOIN " &
                "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, Rabat_Eshop, ID_Skupina, EndPriceCharge " &
                "FROM SYSTEM_Kontakty_Slevy with (nolock) " &
-               "WHERE ID_Skupina_Typ=" & Enums.SlevySkupinyTyp.SkupinaPodskupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1 AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Podskupina_UNI " &
+               "WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaPodskupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1 AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Podskupina_UNI " &
                "               ON Sleva_Podskupina_UNI.ID_Skupina=ListOfProducts.IDPPodskupina " &
                "               LEFT JOIN " &
                "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, Rabat_Eshop, ID_Skupina, EndPriceCharge " &
                "FROM SYSTEM_Kontakty_Slevy with (nolock) " &
-               "WHERE ID_Skupina_Typ=" & Enums.SlevySkupinyTyp.SkupinaProduktova & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1 AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Skupina_UNI " &
+               "WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaSkupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1 AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Skupina_UNI " &
                "               ON Sleva_Skupina_UNI.ID_Skupina=ListOfProducts.IDPSkupina " &
                "               LEFT JOIN " &
                "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, Rabat_Eshop, ID_Skupina, EndPriceCharge " &
                "FROM SYSTEM_Kontakty_Slevy with (nolock) " &
-               "WHERE ID_Skupina_Typ=" & Enums.SlevySkupinyTyp.SkupinaTop & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1 AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Top_UNI " &
+               "WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Global & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1 AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Top_UNI " &
                "               ON Sleva_Top_UNI.ID_Skupina=-1 ", Database.Connection)
 
             'Spusteni hromadneho dotazu a nasledne naplneni Vysledkoveho listu produktu
@@ -311,7 +311,7 @@ Namespace NETCore.Ceny.Prodejni
                 ' minimums. Sortiment and Skupina cards keep their current values and get only the
                 ' end-price markup above.
                 Select Case LocItem.TypSkupiny
-                    Case Enums.TypKarty.Nazev
+                    Case InterfaceDefinition.Produkty.Enums.UrovenSkladu.Nazev
                         LocItem.RabatDodatecny = SQLRead("Rabat_Procenta")
                         LocItem.MarzeProVypocet_zNC = SQLRead("Marze_Procenta")
                         LocItem.RabatEshop = SQLRead("Rabat_Eshop")
@@ -328,8 +328,8 @@ Namespace NETCore.Ceny.Prodejni
                             LocItem.MinimalniRabatZakaznikNastaveno = True
                             LocItem.MinimalniRabatZakaznik = SQLRead("Rabat_Procenta_Min")
                         End If
-                    Case Enums.TypKarty.Sortiment
-                    Case Enums.TypKarty.Skupina
+                    Case InterfaceDefinition.Produkty.Enums.UrovenSkladu.Sortiment
+                    Case InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaSkupina
                 End Select
                 LocItem = Nothing
             End While

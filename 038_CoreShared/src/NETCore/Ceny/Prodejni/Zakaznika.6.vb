@@ -17,7 +17,7 @@ Partial Public Class Zakaznika
         For i = 1 To ListOfProducts.Count
             ' Under NastaveneMan_Produkt the discount is looked up by the product's own ID and
             ' supplier. In every other mode the controlling product's ID and supplier are used.
-            TempSelect = TempSelect & "SELECT " & ListOfProducts(i).IDProdukt & " as IDProdukt, " & IIf(ListOfProducts(i).StanoveniDodatecneSlevy = CatalogItemPrice.ZpusobyStanoveniDodatecneSlevy.NastaveneMan_Produkt, ListOfProducts(i).IDProdukt, ListOfProducts(i).IDProduktRidici) & " as IDProduktRidici, " & IIf(ListOfProducts(i).StanoveniDodatecneSlevy = CatalogItemPrice.ZpusobyStanoveniDodatecneSlevy.NastaveneMan_Produkt, ListOfProducts(i).IDDodavatel, ListOfProducts(i).IDDodavatelRidici) & " as IDDodavatel,  " & ListOfProducts(i).ZarazeniIDNazev & " as IDNazev,  " & ListOfProducts(i).ZarazeniIDSortiment & " as IDSortiment,  " & ListOfProducts(i).ZarazeniIDPodskupina & " as IDPPodskupina,  " & ListOfProducts(i).ZarazeniIDSkupina & " as IDPSkupina  " & " UNION "
+            TempSelect = TempSelect & "SELECT " & ListOfProducts(i).IDProdukt & " as IDProdukt, " & IIf(ListOfProducts(i).StanoveniDodatecneSlevy = RALMETEC.CatalogItemPrice.ZpusobyStanoveniDodatecneSlevy.SlevaProdavanehoProduktu, ListOfProducts(i).IDProdukt, ListOfProducts(i).IDProduktRidici) & " as IDProduktRidici, " & IIf(ListOfProducts(i).StanoveniDodatecneSlevy = RALMETEC.CatalogItemPrice.ZpusobyStanoveniDodatecneSlevy.SlevaProdavanehoProduktu, ListOfProducts(i).IDDodavatel, ListOfProducts(i).IDDodavatelRidici) & " as IDDodavatel,  " & ListOfProducts(i).ZarazeniIDNazev & " as IDNazev,  " & ListOfProducts(i).ZarazeniIDSortiment & " as IDSortiment,  " & ListOfProducts(i).ZarazeniIDPodskupina & " as IDPPodskupina,  " & ListOfProducts(i).ZarazeniIDSkupina & " as IDPSkupina  " & " UNION "
         Next
         ' An empty list leaves only "(" here, so the length passed to Left is -6 and Left throws
         ' ArgumentException. Callers must pass at least one product. Otherwise this cuts the
@@ -76,34 +76,34 @@ Partial Public Class Zakaznika
                     "isnull(Sleva_Top_UNI.Rabat_Procenta_Min,null)))))))))) as Rabat_Procenta_Min " & _
             "FROM      " & TempSelect & _
             "                LEFT JOIN " & _
-            "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,Rabat_Procenta_Min ,  ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & RALMETEC.TypeEnum.TypSkupinyKInterSlevam.Nazev & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & ") Sleva_Nazev_Dodavatel " & _
+            "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,Rabat_Procenta_Min ,  ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Nazev & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & ") Sleva_Nazev_Dodavatel " & _
             "               ON Sleva_Nazev_Dodavatel.ID_Dodavatel=ListOfProducts.IDDodavatel AND Sleva_Nazev_Dodavatel.ID_Skupina=ListOfProducts.IDNazev " & _
             "                LEFT JOIN " & _
-            "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & RALMETEC.TypeEnum.TypSkupinyKInterSlevam.Sortiment & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & ") Sleva_Sortiment_Dodavatel " & _
+            "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Sortiment & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & ") Sleva_Sortiment_Dodavatel " & _
             "               ON Sleva_Sortiment_Dodavatel.ID_Dodavatel=ListOfProducts.IDDodavatel AND Sleva_Sortiment_Dodavatel.ID_Skupina=ListOfProducts.IDSortiment " & _
             "                LEFT JOIN " & _
-            "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & RALMETEC.TypeEnum.TypSkupinyKInterSlevam.Podskupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & ") Sleva_Podskupina_Dodavatel " & _
+            "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaPodskupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & ") Sleva_Podskupina_Dodavatel " & _
             "               ON Sleva_Podskupina_Dodavatel.ID_Dodavatel=ListOfProducts.IDDodavatel AND Sleva_Podskupina_Dodavatel.ID_Skupina=ListOfProducts.IDPPodskupina " & _
             "                LEFT JOIN " & _
-            "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & RALMETEC.TypeEnum.TypSkupinyKInterSlevam.Dodavatel & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & ") Sleva_Skupina_Dodavatel " & _
+            "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaSkupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & ") Sleva_Skupina_Dodavatel " & _
             "               ON Sleva_Skupina_Dodavatel.ID_Dodavatel=ListOfProducts.IDDodavatel AND Sleva_Skupina_Dodavatel.ID_Skupina=ListOfProducts.IDPSkupina " & _
             "                LEFT JOIN " & _
-            "               (SELECT Rabat_Procenta,Marze_Procenta, Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & RALMETEC.TypeEnum.TypSkupinyKInterSlevam.Top & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & ") Sleva_Top_Dodavatel " & _
+            "               (SELECT Rabat_Procenta,Marze_Procenta, Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Global & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & ") Sleva_Top_Dodavatel " & _
             "               ON Sleva_Top_Dodavatel.ID_Dodavatel=ListOfProducts.IDDodavatel AND Sleva_Top_Dodavatel.ID_Skupina=-1 " & _
             "                               LEFT JOIN " & _
-            "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & RALMETEC.TypeEnum.TypSkupinyKInterSlevam.Nazev & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1) Sleva_Nazev_UNI " & _
+            "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Nazev & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1) Sleva_Nazev_UNI " & _
             "               ON Sleva_Nazev_UNI.ID_Skupina=ListOfProducts.IDNazev " & _
             "                LEFT JOIN " & _
-            "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & RALMETEC.TypeEnum.TypSkupinyKInterSlevam.Sortiment & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1) Sleva_Sortiment_UNI " & _
+            "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Sortiment & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1) Sleva_Sortiment_UNI " & _
             "               ON Sleva_Sortiment_UNI.ID_Skupina=ListOfProducts.IDSortiment " & _
             "                LEFT JOIN " & _
-            "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & RALMETEC.TypeEnum.TypSkupinyKInterSlevam.Podskupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1) Sleva_Podskupina_UNI " & _
+            "               (SELECT Rabat_Procenta, Marze_Procenta, Marze_Procenta_Min, Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaPodskupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1) Sleva_Podskupina_UNI " & _
             "               ON Sleva_Podskupina_UNI.ID_Skupina=ListOfProducts.IDPPodskupina " & _
             "                LEFT JOIN " & _
-            "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & RALMETEC.TypeEnum.TypSkupinyKInterSlevam.Dodavatel & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1) Sleva_Skupina_UNI " & _
+            "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaSkupina & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1) Sleva_Skupina_UNI " & _
             "               ON Sleva_Skupina_UNI.ID_Skupina=ListOfProducts.IDPSkupina " & _
             "                LEFT JOIN " & _
-            "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & RALMETEC.TypeEnum.TypSkupinyKInterSlevam.Top & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1) Sleva_Top_UNI " & _
+            "               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Global & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1) Sleva_Top_UNI " & _
             "               ON Sleva_Top_UNI.ID_Skupina=-1 ", Database.Connection)
         Dim sdr As SqlClient.SqlDataReader = cmd.ExecuteReader
 
@@ -213,13 +213,13 @@ Partial Public Class Zakaznika
                     "isnull(Akce.Cena,0.000) as Cena, " & _
                     "isnull(Akce.DisableMinProfit,0) as DisableMinProfit, " & _
             "				isnull(Akce.ActionPriceOnly,0) as ActionPriceOnly , " & _
-                    "isnull(Akce.DestUserType," & RALMETEC.TypeEnum.typActionDestUserType.dutPriceForConsument & ") as DestUserType, " & _
+                    "isnull(Akce.DestUserType," & RALMETECNews.NewsItemUserType.Everybody & ") as DestUserType, " & _
                     "isnull(Akce.Nazev, '') as Nazev, " & _
                     "CASE " & _
-                        "WHEN Akce.Potvrdit_Odberatele=1 AND isnull(StavAkceOdberatel.Stav,-1) = " & RALMETEC.TypeEnum.typActionUserResponse.NePotvrzeno & " THEN 0 " & _
-                        "WHEN Akce.Potvrdit_Odberatele=0 AND isnull(StavAkceOdberatel.Stav,-1) = " & RALMETEC.TypeEnum.typActionUserResponse.NePotvrzeno & " THEN 1 " & _
-                        "WHEN isnull(StavAkceOdberatel.Stav,-1) = " & RALMETEC.TypeEnum.typActionUserResponse.Potvrzeno & " THEN 1 " & _
-                        "WHEN isnull(StavAkceOdberatel.Stav,-1) = " & RALMETEC.TypeEnum.typActionUserResponse.Odmitnuto & " THEN 0 " & _
+                        "WHEN Akce.Potvrdit_Odberatele=1 AND isnull(StavAkceOdberatel.Stav,-1) = " & Marketing.PartnerActionEvaluation.NotDefined & " THEN 0 " & _
+                        "WHEN Akce.Potvrdit_Odberatele=0 AND isnull(StavAkceOdberatel.Stav,-1) = " & Marketing.PartnerActionEvaluation.NotDefined & " THEN 1 " & _
+                        "WHEN isnull(StavAkceOdberatel.Stav,-1) = " & Marketing.PartnerActionEvaluation.Yes & " THEN 1 " & _
+                        "WHEN isnull(StavAkceOdberatel.Stav,-1) = " & Marketing.PartnerActionEvaluation.No & " THEN 0 " & _
                     "ELSE 0 " & _
                     "END as Povoleno, " & _
             "				SKLAD_Produkty_Pevnekurzy_Akce.Kurz as Kurz, " & _
@@ -252,7 +252,7 @@ Partial Public Class Zakaznika
                 ' dutPriceForPartner only when one is (IDPartner > 0). Every other type, including
                 ' the dutPriceForConsument default, always applies.
                 Select Case CInt(Val(sdr("DestUserType") & ""))
-                    Case RALMETEC.TypeEnum.typActionDestUserType.dutPriceForAll
+                    Case RALMETECNews.NewsItemUserType.NotRegisteredOnly
                         If IDPartner < 1 Then
                             Produkt.CenaAkcni = sdr("Cena")
                             Produkt.CenaAkcniNastavena = True
@@ -262,7 +262,7 @@ Partial Public Class Zakaznika
                             Produkt.CenaAkcniVypnoutOchranuMarze = IIf(sdr("DisableMinProfit") = 1, True, False)
                             Produkt.CenaAkcniVzdyPouzit = IIf(sdr("ActionPriceOnly") = 1, True, False)
                         End If
-                    Case RALMETEC.TypeEnum.typActionDestUserType.dutPriceForPartner
+                    Case RALMETECNews.NewsItemUserType.RegisteredOnly
                         If IDPartner > 0 Then
                             Produkt.CenaAkcni = sdr("Cena")
                             Produkt.CenaAkcniNastavena = True

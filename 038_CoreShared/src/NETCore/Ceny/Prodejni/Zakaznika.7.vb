@@ -170,51 +170,51 @@ Namespace NETCore.Ceny.Prodejni
                 "                isnull(Marze_Nazev.TypSlevy,isnull(Marze_Sortiment.TypSlevy,isnull(Marze_Podskupina.TypSlevy,isnull(Marze_Skupina.TypSlevy,isnull(Marze_Global.TypSlevy,0))))) as TypSlevy" & _
                 " FROM          " & ValuesString & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta , Marze_Procenta_Min, Marze_Procenta_Max, TypSlevy, EndPriceCharge FROM SYSTEM_Kontakty_Ceny_Marze with (nolock) WHERE ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Nazev & " AND ID_Area=" & IDArea & ") Marze_Nazev " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta , Marze_Procenta_Min, Marze_Procenta_Max, TypSlevy, EndPriceCharge FROM SYSTEM_Kontakty_Ceny_Marze with (nolock) WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Nazev & " AND ID_Area=" & IDArea & ") Marze_Nazev " & _
                 "                ON ListOfProducts.IDNazev = Marze_Nazev.ID_Skupina AND ListOfProducts.IDDodavatel = Marze_Nazev.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta , Marze_Procenta_Min, Marze_Procenta_Max, TypSlevy, EndPriceCharge FROM SYSTEM_Kontakty_Ceny_Marze with (nolock) WHERE ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Sortiment & " AND ID_Area=" & IDArea & ") Marze_Sortiment " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta , Marze_Procenta_Min, Marze_Procenta_Max, TypSlevy, EndPriceCharge FROM SYSTEM_Kontakty_Ceny_Marze with (nolock) WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Sortiment & " AND ID_Area=" & IDArea & ") Marze_Sortiment " & _
                 "                ON ListOfProducts.IDSortiment = Marze_Sortiment.ID_Skupina AND ListOfProducts.IDDodavatel = Marze_Sortiment.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta , Marze_Procenta_Min, Marze_Procenta_Max, TypSlevy, EndPriceCharge FROM SYSTEM_Kontakty_Ceny_Marze with (nolock) WHERE ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Podskupina & " AND ID_Area=" & IDArea & ") Marze_Podskupina " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta , Marze_Procenta_Min, Marze_Procenta_Max, TypSlevy, EndPriceCharge FROM SYSTEM_Kontakty_Ceny_Marze with (nolock) WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaPodskupina & " AND ID_Area=" & IDArea & ") Marze_Podskupina " & _
                 "                ON ListOfProducts.IDPodskupina = Marze_Podskupina.ID_Skupina AND ListOfProducts.IDDodavatel = Marze_Podskupina.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta , Marze_Procenta_Min, Marze_Procenta_Max, TypSlevy, EndPriceCharge FROM SYSTEM_Kontakty_Ceny_Marze with (nolock) WHERE ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Skupina & " AND ID_Area=" & IDArea & ") Marze_Skupina " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta , Marze_Procenta_Min, Marze_Procenta_Max, TypSlevy, EndPriceCharge FROM SYSTEM_Kontakty_Ceny_Marze with (nolock) WHERE ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaSkupina & " AND ID_Area=" & IDArea & ") Marze_Skupina " & _
                 "                ON ListOfProducts.IDSkupina = Marze_Skupina.ID_Skupina AND ListOfProducts.IDDodavatel = Marze_Skupina.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
                 "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta , Marze_Procenta_Min, Marze_Procenta_Max, TypSlevy, EndPriceCharge FROM SYSTEM_Kontakty_Ceny_Marze with (nolock) WHERE ID_Skupina_Typ=-1 AND ID_Skupina=-1 AND ID_Area=" & IDArea & ") Marze_Global " & _
                 "                ON ListOfProducts.IDDodavatel = Marze_Global.ID_Kontakt " & _
                 "                              " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDHladina & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Nazev & " AND ID_Area=" & IDArea & ") MarzeMin_Nazev " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDHladina & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Nazev & " AND ID_Area=" & IDArea & ") MarzeMin_Nazev " & _
                 "                ON ListOfProducts.IDNazev = MarzeMin_Nazev.ID_Skupina AND ListOfProducts.IDDodavatel = MarzeMin_Nazev.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDHladina & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Sortiment & " AND ID_Area=" & IDArea & ") MarzeMin_Sortiment " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDHladina & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Sortiment & " AND ID_Area=" & IDArea & ") MarzeMin_Sortiment " & _
                 "                ON ListOfProducts.IDSortiment = MarzeMin_Sortiment.ID_Skupina AND ListOfProducts.IDDodavatel = MarzeMin_Sortiment.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDHladina & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Podskupina & " AND ID_Area=" & IDArea & ") MarzeMin_Podskupina " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDHladina & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaPodskupina & " AND ID_Area=" & IDArea & ") MarzeMin_Podskupina " & _
                 "                ON ListOfProducts.IDPodskupina = MarzeMin_Podskupina.ID_Skupina AND ListOfProducts.IDDodavatel = MarzeMin_Podskupina.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min  FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDHladina & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Skupina & " AND ID_Area=" & IDArea & ") MarzeMin_Skupina " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min  FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDHladina & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaSkupina & " AND ID_Area=" & IDArea & ") MarzeMin_Skupina " & _
                 "                ON ListOfProducts.IDSkupina = MarzeMin_Skupina.ID_Skupina AND ListOfProducts.IDDodavatel = MarzeMin_Skupina.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDHladina & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.CenaObecna & " AND ID_Skupina=-1 AND ID_Area=" & IDArea & ") MarzeMin_Global " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDHladina & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Global & " AND ID_Skupina=-1 AND ID_Area=" & IDArea & ") MarzeMin_Global " & _
                 "                ON ListOfProducts.IDDodavatel = MarzeMin_Global.ID_Kontakt " & _
                 "                              " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IdReferencniHladiny & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Nazev & " AND ID_Area=" & IDArea & ") RefMarzeMin_Nazev " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IdReferencniHladiny & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Nazev & " AND ID_Area=" & IDArea & ") RefMarzeMin_Nazev " & _
                 "                ON ListOfProducts.IDNazev = RefMarzeMin_Nazev.ID_Skupina AND ListOfProducts.IDDodavatel = RefMarzeMin_Nazev.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IdReferencniHladiny & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Sortiment & " AND ID_Area=" & IDArea & ") RefMarzeMin_Sortiment " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IdReferencniHladiny & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Sortiment & " AND ID_Area=" & IDArea & ") RefMarzeMin_Sortiment " & _
                 "                ON ListOfProducts.IDSortiment = RefMarzeMin_Sortiment.ID_Skupina AND ListOfProducts.IDDodavatel = RefMarzeMin_Sortiment.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IdReferencniHladiny & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Podskupina & " AND ID_Area=" & IDArea & ") RefMarzeMin_Podskupina " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IdReferencniHladiny & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaPodskupina & " AND ID_Area=" & IDArea & ") RefMarzeMin_Podskupina " & _
                 "                ON ListOfProducts.IDPodskupina = RefMarzeMin_Podskupina.ID_Skupina AND ListOfProducts.IDDodavatel = RefMarzeMin_Podskupina.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min  FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IdReferencniHladiny & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.Ceny_Skupina & " AND ID_Area=" & IDArea & ") RefMarzeMin_Skupina " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min  FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IdReferencniHladiny & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.ProduktovaSkupina & " AND ID_Area=" & IDArea & ") RefMarzeMin_Skupina " & _
                 "                ON ListOfProducts.IDSkupina = RefMarzeMin_Skupina.ID_Skupina AND ListOfProducts.IDDodavatel = RefMarzeMin_Skupina.ID_Kontakt " & _
                 "               LEFT JOIN                " & _
-                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IdReferencniHladiny & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Enums.SkupinaTyp.CenaObecna & " AND ID_Skupina=-1 AND ID_Area=" & IDArea & ") RefMarzeMin_Global " & _
+                "               (SELECT ID, ID_Kontakt, ID_Skupina, Marze_Procenta_Min FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IdReferencniHladiny & "  AND ID_Skupina_Typ=" & InterfaceDefinition.Produkty.Enums.UrovenSkladu.Global & " AND ID_Skupina=-1 AND ID_Area=" & IDArea & ") RefMarzeMin_Global " & _
                 "                ON ListOfProducts.IDDodavatel = RefMarzeMin_Global.ID_Kontakt " & _
                 "                "
 

@@ -90,7 +90,7 @@ Namespace NETCore.Ceny.Prodejni
          "			GLOBAL_DPH_Sazby DPHProdukt with (nolock) ON DPHProdukt.ID = Produkty.ID_SazbaDPH "
 
 
-            cmd = New SqlClient.SqlCommand(sqlText, Core.Shared.NETCore.Database.Connection)
+            cmd = New SqlClient.SqlCommand(sqlText, Core.Shared.Database.Connection)
 
             rs = cmd.ExecuteReader
 
@@ -158,7 +158,7 @@ Namespace NETCore.Ceny.Prodejni
                 End With
             Loop
 
-            Core.Shared.NETCore.Database.Close(rs, cmd)
+            Core.Shared.Database.Close(rs, cmd)
 
 
         End Sub

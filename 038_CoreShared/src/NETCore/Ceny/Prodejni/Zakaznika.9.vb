@@ -160,7 +160,7 @@ Namespace NETCore.Ceny.Prodejni
                     'provizni dodavatel
                 ElseIf setting.PriceType = Core.[Shared].Partneri.Partner.CenovyRezimZakaznika.Rabat_z_MOC Then
                     'ceny
-                    If iProduct.TypSlevy = InterfaceDefinition.Enums.TypSlevy.Rabat And marza > 0 And iProduct.CenaPultova > marza And setting.IDPriceLevel > 0 Then
+                    If iProduct.TypSlevy = InterfaceDefinition.Enums.TypSlevy._PomerMOCMarze And marza > 0 And iProduct.CenaPultova > marza And setting.IDPriceLevel > 0 Then
                         ' Margin as a percent of marza: marza 80 and counter price 100 give 25 %.
                         Dim CelkovaMarze As Double = (100 / marza) * (iProduct.CenaPultova - marza)
                         Dim PodilMarze As Double = iProduct.RabatZakladni + iProduct.RabatDodatecny + iProduct.RabatMnozstevni + iProduct.RabatSpecialni

@@ -112,11 +112,11 @@ Namespace NETCore.Ceny.Prodejni
                                                 "		ON Skupina.ID_Sortiment = Rabat_Sortiment.ID_Skupina AND " & IDSupplier & " = Rabat_Sortiment.ID_Kontakt " &
                                                 "		LEFT JOIN  " &
                                                 "		(SELECT ID, ID_Kontakt, ID_Skupina, Rabat_Procenta as Rabat FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDPriceLevel & " " &
-                                                " AND ID_Skupina_Typ=" & UrovenSkladu.Podskupina & " AND isnull(ID_Area,-1)=" & IDPriceArea & ") Rabat_Podskupina " &
+                                                " AND ID_Skupina_Typ=" & UrovenSkladu.ProduktovaPodskupina & " AND isnull(ID_Area,-1)=" & IDPriceArea & ") Rabat_Podskupina " &
                                                 "		ON Skupina.ID_Podskupina = Rabat_Podskupina.ID_Skupina AND " & IDSupplier & " = Rabat_Podskupina.ID_Kontakt " &
                                                 "		LEFT JOIN  " &
                                                 "		(SELECT ID, ID_Kontakt, ID_Skupina, Rabat_Procenta  as Rabat FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDPriceLevel & " " &
-                                                " AND ID_Skupina_Typ=" & UrovenSkladu.Skupina & " AND isnull(ID_Area,-1)=" & IDPriceArea & ") Rabat_Skupina " &
+                                                " AND ID_Skupina_Typ=" & UrovenSkladu.ProduktovaSkupina & " AND isnull(ID_Area,-1)=" & IDPriceArea & ") Rabat_Skupina " &
                                                 "		ON Skupina.ID_Skupina = Rabat_Skupina.ID_Skupina AND " & IDSupplier & " = Rabat_Skupina.ID_Kontakt " &
                                                 "		LEFT JOIN  " &
                                                 "		(SELECT ID, ID_Kontakt, ID_Skupina, Rabat_Procenta as Rabat FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDPriceLevel & " " &
@@ -134,11 +134,11 @@ Namespace NETCore.Ceny.Prodejni
                                                 "		ON Skupina.ID_Sortiment = BaseRabat_Sortiment.ID_Skupina AND " & IDSupplier & " = BaseRabat_Sortiment.ID_Kontakt " &
                                                 "		LEFT JOIN  " &
                                                 "		(SELECT ID, ID_Kontakt, ID_Skupina, Rabat_Procenta as Rabat FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDPriceLevel & " " &
-                                                " AND ID_Skupina_Typ=" & UrovenSkladu.Podskupina & " AND isnull(ID_Area,-1)=-1) BaseRabat_Podskupina " &
+                                                " AND ID_Skupina_Typ=" & UrovenSkladu.ProduktovaPodskupina & " AND isnull(ID_Area,-1)=-1) BaseRabat_Podskupina " &
                                                 "		ON Skupina.ID_Podskupina = BaseRabat_Podskupina.ID_Skupina AND " & IDSupplier & " = BaseRabat_Podskupina.ID_Kontakt " &
                                                 "		LEFT JOIN  " &
                                                 "		(SELECT ID, ID_Kontakt, ID_Skupina, Rabat_Procenta  as Rabat FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDPriceLevel & " " &
-                                                " AND ID_Skupina_Typ=" & UrovenSkladu.Skupina & " AND isnull(ID_Area,-1)=-1) BaseRabat_Skupina " &
+                                                " AND ID_Skupina_Typ=" & UrovenSkladu.ProduktovaSkupina & " AND isnull(ID_Area,-1)=-1) BaseRabat_Skupina " &
                                                 "		ON Skupina.ID_Skupina = BaseRabat_Skupina.ID_Skupina AND " & IDSupplier & " = BaseRabat_Skupina.ID_Kontakt " &
                                                 "		LEFT JOIN  " &
                                                 "		(SELECT ID, ID_Kontakt, ID_Skupina, Rabat_Procenta as Rabat FROM SYSTEM_Kontakty_Ceny with (nolock) WHERE ID_Hladina=" & IDPriceLevel & " " &

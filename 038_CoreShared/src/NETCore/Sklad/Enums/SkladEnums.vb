@@ -42,4 +42,11 @@ Public Enum DruhPrijmu
   PrijemZVyroby = 13
 
 End Enum
+''' <summary>
+''' Typ radku dokladu zapisovany vydejkou do DOKLADY_Polozky.ID_Typ.
+''' </summary>
+Public Enum TypDokladu
+  Sluzba = 2
+  Komentar = 6
+End Enum
 End Namespace
