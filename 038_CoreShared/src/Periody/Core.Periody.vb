@@ -2,7 +2,7 @@ Namespace Periody
 Public Class UI
 
     ''' <summary>
-    ''' Months 1-3 give quarter 1, 4-6 quarter 2, and so on; for example 8 gives ctvrtleti_3. A
+    ''' Months 1-3 give quarter 1, 4-6 quarter 2, and so on; for example 8 gives Q3. A
     ''' month outside 1-12 matches no branch and yields the enum's zero value.
     ''' </summary>
     Public Shared Function MesicToCtvrtleti(ByVal Mesic As Integer) As InterfaceDefinition.Periody.Enums.Ctvrtleti
