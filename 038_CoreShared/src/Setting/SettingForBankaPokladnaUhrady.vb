@@ -88,7 +88,7 @@ Public Class SettingForBankaPokladnaUhrady
                         End If
                         Ucet.SystemoveCisloUctu = Trim(dr.Item("CisloUctu_System") & "")
                         Ucet.ID_Mena = Val(dr.Item("ID_Mena") & "")
-                        Ucet.Mena = Ciselniky.Ciselnik.GetItem(Val(dr.Item("ID_Mena") & ""), 2)
+                        Ucet.Mena = Ciselniky.Ciselnik.GetItem(Val(dr.Item("ID_Mena") & ""), Ciselniky.Trida.MENA_Kod)
                         Ucet.VolbyTisku = Val(dr.Item("VolbaTisku") & "")
                         Ucet.num_BLZ = Trim(dr.Item("BLZ") & "")
                         Ucet.num_IBAN = Trim(dr.Item("IBAN") & "")
