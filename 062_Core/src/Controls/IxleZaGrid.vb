@@ -564,6 +564,8 @@ Public Class IxleZaGrid
             iAdapter1.Fill(ds, "Tbl")
             iAdapter2 = NewAdapter(SQL2)
             iAdapter2.Fill(ds, "Tbl2")
+            Core.NETCore.Database.Close(iAdapter1)
+            Core.NETCore.Database.Close(iAdapter2)
             ' Podřízené řádky bez nadřízeného nejsou chybou, proto bez omezení (constraint).
             ds.Relations.Add("Band 1", ds.Tables("Tbl").Columns(ParentColumn), ds.Tables("Tbl2").Columns(ChildColumn), False)
             BindLoaded(ds, Selection)
@@ -624,10 +626,13 @@ Public Class IxleZaGrid
                 If Pager.CurrentPageIndex > Pager.PageCount Then Pager.CurrentPageIndex = Pager.PageCount
                 If Pager.CurrentPageIndex < 1 Then Pager.CurrentPageIndex = 1
                 Dim SortColumn As String = IIf(Pager.ColumnSortOver = "", KeyColumn, Pager.ColumnSortOver).ToString
-                iAdapter1 = NewAdapter("SELECT * FROM (" & SQL & ") DTBLPAGE ORDER BY [" & SortColumn & "] OFFSET @Od ROWS FETCH NEXT @Pocet ROWS ONLY")
+                ' Řádky se očíslují podle řadicího sloupce a načte se jen rozsah aktuální stránky;
+                ' pomocný sloupec s číslem řádku se z výsledku odebere.
+                iAdapter1 = NewAdapter("SELECT * FROM (SELECT DTBLPAGE.*, ROW_NUMBER() OVER (ORDER BY [" & SortColumn & "]) AS IxlRadekStranky FROM (" & SQL & ") DTBLPAGE) DTBLROWS WHERE IxlRadekStranky > @Od AND IxlRadekStranky <= @Do ORDER BY IxlRadekStranky")
                 iAdapter1.SelectCommand.Parameters.AddWithValue("@Od", (Pager.CurrentPageIndex - 1) * Pager.PageSize)
-                iAdapter1.SelectCommand.Parameters.AddWithValue("@Pocet", Pager.PageSize)
+                iAdapter1.SelectCommand.Parameters.AddWithValue("@Do", Pager.CurrentPageIndex * Pager.PageSize)
                 iAdapter1.Fill(ds, "Tbl")
+                ds.Tables("Tbl").Columns.Remove("IxlRadekStranky")
                 If OldPages <> Pager.PageCount Then RaiseEvent OnPageCountChanged(Pager.PageCount)
             Else
                 iAdapter1 = NewAdapter(SQL)
