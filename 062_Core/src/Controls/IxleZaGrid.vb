@@ -740,7 +740,6 @@ Public Class IxleZaGrid
             For Each c As DataColumn In ReadOnlyCols
                 c.ReadOnly = True
             Next
-            Me.Rows.Refresh(RefreshRow.ReloadData)
             RefreshSummaries()
             If SelectRow And Fresh.Rows.Count > 0 Then SelectIDs(New List(Of Integer)({ID}), iLastKeyColumn)
             UpdateInfoPanel()
@@ -780,10 +779,12 @@ Public Class IxleZaGrid
                 Dim Band As UltraGridBand = Me.DisplayLayout.Bands(0)
                 If Not Band.Columns.Exists(f.ColumnKey) Then Continue For
                 Dim Key As String = "SUM_" & f.ColumnKey & "_" & CInt(f.SummaryType)
-                If Not Band.Summaries.Exists(Key) Then
-                    Band.Summaries.Add(Key, f.SummaryType, Band.Columns(f.ColumnKey))
+                ' Součty pásma se volají pozdní vazbou, jak je mřížka nabízí (Exists, Add, Item).
+                Dim Summaries As Object = Band.Summaries
+                If Not Summaries.Exists(Key) Then
+                    Summaries.Add(Key, f.SummaryType, Band.Columns(f.ColumnKey))
                 End If
-                Band.Summaries(Key).DisplayFormat = f.FormatString
+                Summaries(Key).DisplayFormat = f.FormatString
             Catch
             End Try
         Next
