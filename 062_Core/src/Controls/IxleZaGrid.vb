@@ -522,7 +522,7 @@ Public Class IxleZaGrid
     ''' Načte dotaz a ohlásí začátek a konec načítání (OnAsyncLoadStart, OnAsyncDataLoaded,
     ''' OnAsyncLoadEnd). Sloupec KeyColumn nese ID řádku pro výběr a obnovu řádků.
     ''' </summary>
-    Public Sub LoadDataAsync(ByVal SQL As String, Optional ByVal KeepSelection As Boolean = True, Optional ByVal ParentForm As Form = Nothing, Optional ByVal SortColumn As String = "", Optional ByVal KeyColumn As String = "ID")
+    Public Sub LoadDataAsync(ByVal SQL As String, Optional ByVal KeepSelection As Boolean = True, Optional ByVal ParentForm As Control = Nothing, Optional ByVal SortColumn As String = "", Optional ByVal KeyColumn As String = "ID")
         RaiseEvent OnAsyncLoadStart()
         Try
             If SortColumn <> "" Then Pager.ColumnSortOver = SortColumn
@@ -533,7 +533,7 @@ Public Class IxleZaGrid
     End Sub
 
     ''' <summary>Jako LoadDataAsync, jen pro stránkování a počet řádků slouží dotaz CountSQL.</summary>
-    Public Sub LoadDataAsyncCustom(ByVal SQL As String, ByVal CountSQL As String, Optional ByVal KeepSelection As Boolean = True, Optional ByVal ParentForm As Form = Nothing, Optional ByVal SortColumn As String = "", Optional ByVal KeyColumn As String = "ID")
+    Public Sub LoadDataAsyncCustom(ByVal SQL As String, ByVal CountSQL As String, Optional ByVal KeepSelection As Boolean = True, Optional ByVal ParentForm As Control = Nothing, Optional ByVal SortColumn As String = "", Optional ByVal KeyColumn As String = "ID")
         RaiseEvent OnAsyncLoadStart()
         Try
             If SortColumn <> "" Then Pager.ColumnSortOver = SortColumn
@@ -547,7 +547,7 @@ Public Class IxleZaGrid
     ''' Načte dvě úrovně: SQL1 jako nadřízené řádky, SQL2 jako podřízené, svázané sloupci
     ''' ParentColumn (v SQL1) a ChildColumn (v SQL2).
     ''' </summary>
-    Public Sub LoadDataAsyncMultiBand(ByVal SQL1 As String, ByVal SQL2 As String, ByVal ParentColumn As String, ByVal ChildColumn As String, Optional ByVal KeepSelection As Boolean = True, Optional ByVal ParentForm As Form = Nothing)
+    Public Sub LoadDataAsyncMultiBand(ByVal SQL1 As String, ByVal SQL2 As String, ByVal ParentColumn As String, ByVal ChildColumn As String, Optional ByVal KeepSelection As Boolean = True, Optional ByVal ParentForm As Control = Nothing)
         RaiseEvent OnAsyncLoadStart()
         Dim Selection As List(Of Integer) = Nothing
         Try

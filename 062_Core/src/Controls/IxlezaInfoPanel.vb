@@ -8,10 +8,10 @@ Public Class IxlezaInfoPanel
 
     Public Enum LabelTypes
         Information = 0
-        Warning = 1
-        [Error] = 2
-        Success = 3
-        Hidden = 4
+        Success = 1
+        Warning = 2
+        Hidden = 3
+        [Error] = 4
         Alert = [Error]
         Chyba = [Error]
         elt_Warning = Warning
@@ -99,7 +99,7 @@ Public Class IxlezaInfoPanel
     Private iLabelType As LabelTypes = LabelTypes.Information
 
     ''' <summary>Naplní a ukáže panel; UnlockButton ukáže tlačítko Odemknout.</summary>
-    Public Sub InitInfoPanel(ByVal Caption As String, ByVal Description As String, ByVal Type As LabelTypes, Optional ByVal UnlockButton As Boolean = False)
+    Public Sub InitInfoPanel(ByVal Caption As String, ByVal Description As String, Optional ByVal Type As LabelTypes = LabelTypes.Information, Optional ByVal UnlockButton As Boolean = False)
         LblCaption.Text = Caption
         LblDescription.Text = Description
         BtnUnlock.Visible = UnlockButton
