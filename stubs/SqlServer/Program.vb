@@ -1,0 +1,106 @@
+' Stand-in for Microsoft SQL Server: a small TDS server on 127.0.0.1 (port 1433 by default) that
+' runs the program's T-SQL on a local PostgreSQL through Npgsql, and the loader of db/.
+'   mono bin/SqlServer.exe --pg "Host=127.0.0.1;Port=54320;Username=postgres" [--port 1433]
+'   mono bin/SqlServer.exe --pg "..." --database IxleZa --load db     (only when the database is new)
+' A SQL Server database NAME is the PostgreSQL database name in lower case.
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Text.RegularExpressions
+Imports System.Threading
+Imports Npgsql
+
+Module Program
+
+    Function Main(args As String()) As Integer
+        Dim port = 1433
+        Dim pg = "Host=127.0.0.1;Port=54320;Username=postgres"
+        Dim database As String = "IxleZa"
+        Dim load As String = Nothing
+        For i = 0 To args.Length - 2
+            Select Case args(i)
+                Case "--port" : port = CInt(args(i + 1))
+                Case "--pg" : pg = args(i + 1)
+                Case "--database" : database = args(i + 1)
+                Case "--load" : load = args(i + 1)
+            End Select
+        Next
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
+        If load IsNot Nothing Then Return Loader.Load(pg, database, load)
+
+        Dim listener As New TcpListener(IPAddress.Loopback, port)
+        listener.Start()
+        Console.WriteLine("SQL Server stand-in listening on 127.0.0.1:" & port)
+        Do
+            Dim client = listener.AcceptTcpClient()
+            client.NoDelay = True
+            Dim s As New Session(client, pg)
+            Dim th As New Thread(AddressOf s.Run) With {.IsBackground = True}
+            th.CurrentCulture = Globalization.CultureInfo.InvariantCulture
+            th.Start()
+        Loop
+    End Function
+
+End Module
+
+''' <summary>Creates the database and loads db/NN_name.sql (batches split at GO lines) through the stand-in.</summary>
+Public Module Loader
+    Public Function Load(pgBase As String, database As String, folder As String) As Integer
+        Dim dbName = database.ToLowerInvariant()
+        Using adm As New NpgsqlConnection(pgBase & ";Database=postgres")
+            adm.Open()
+            Using c As New NpgsqlCommand("select count(*) from pg_database where datname = @n", adm)
+                c.Parameters.AddWithValue("n", dbName)
+                If CLng(c.ExecuteScalar()) > 0 Then
+                    Console.WriteLine("Database " & database & " exists; db/ not loaded again.")
+                    Return 0
+                End If
+            End Using
+            Using c As New NpgsqlCommand("create database """ & dbName.Replace("""", "") & """ template template0 encoding 'UTF8'", adm)
+                c.ExecuteNonQuery()
+            End Using
+            Using c As New NpgsqlCommand("alter database """ & dbName.Replace("""", "") & """ set search_path = dbo, public; " &
+                                         "alter database """ & dbName.Replace("""", "") & """ set datestyle = 'ISO, DMY'", adm)
+                c.ExecuteNonQuery()
+            End Using
+        End Using
+        Try
+            Using pg As New NpgsqlConnection(pgBase & ";Database=" & dbName)
+                pg.Open()
+                Using setup As New StreamReader(GetType(Loader).Assembly.GetManifestResourceStream("PgSetup.sql"))
+                    Using c As New NpgsqlCommand(setup.ReadToEnd(), pg)
+                        c.ExecuteNonQuery()
+                    End Using
+                End Using
+                pg.ReloadTypes()
+                Dim names = NameCatalog.ForDatabase(dbName, pg)
+                Dim files = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.sql").OrderBy(Function(f) Path.GetFileName(f), StringComparer.Ordinal).ToArray(), New String() {})
+                For Each f In files
+                    Dim batches = Regex.Split(File.ReadAllText(f), "^\s*GO\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
+                    For Each b In batches
+                        If b.Trim() = "" Then Continue For
+                        Try
+                            Dim run As New Runner(pg, Nothing, names, New SessionState)
+                            run.RunBatch(b)
+                        Catch ex As SqlError
+                            Throw New Exception(Path.GetFileName(f) & ": " & ex.Message & vbLf & b, ex)
+                        End Try
+                    Next
+                    Console.WriteLine("Loaded " & Path.GetFileName(f))
+                Next
+            End Using
+        Catch ex As Exception
+            ' A half-loaded database would never be loaded again: drop it.
+            Console.Error.WriteLine(ex.Message)
+            NpgsqlConnection.ClearAllPools()
+            Using adm As New NpgsqlConnection(pgBase & ";Database=postgres")
+                adm.Open()
+                Using c As New NpgsqlCommand("drop database if exists """ & dbName.Replace("""", "") & """", adm)
+                    c.ExecuteNonQuery()
+                End Using
+            End Using
+            Return 1
+        End Try
+        Return 0
+    End Function
+End Module

@@ -1,0 +1,495 @@
+' Stand-in for SQL Server's T-SQL dialect: rewrites one T-SQL statement into PostgreSQL SQL for
+' the SQL Server stand-in (bracketed names, table hints, TOP, convert/cast types, date functions,
+' #temp and @table names, T-SQL DDL types and IDENTITY, UPDATE/DELETE with FROM ...).
+Imports System.Text
+Imports System.Text.RegularExpressions
+
+Public Interface IRewriteContext
+    ''' <summary>Placeholder (@pN) that stands for a scalar variable or parameter.</summary>
+    Function VarRef(name As String) As String
+    Function IsTableVar(name As String) As Boolean
+    ''' <summary>SQL for @@ROWCOUNT, @@TRANCOUNT ...</summary>
+    Function SysVar(name As String) As String
+End Interface
+
+Public Class Rewritten
+    Public Sql As String
+    Public Kind As String = "OTHER"
+    Public IsDdl As Boolean
+    Public Spellings As New Dictionary(Of String, String)
+    Public FuncNames As New HashSet(Of String)
+End Class
+
+Public Class Rewriter
+    Private ReadOnly Tl As List(Of Token)
+    Private ReadOnly Ctx As IRewriteContext
+    Private ReadOnly Res As New Rewritten
+    Private Ddl As Boolean
+
+    Private Shared ReadOnly Hints As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "NOLOCK", "READUNCOMMITTED", "ROWLOCK", "UPDLOCK", "HOLDLOCK", "NOWAIT", "READPAST", "TABLOCK", "TABLOCKX",
+        "PAGLOCK", "XLOCK", "INDEX", "FORCESEEK", "NOEXPAND", "SERIALIZABLE", "REPEATABLEREAD", "READCOMMITTED", "READCOMMITTEDLOCK"}
+    ' Words PostgreSQL reserves that SQL Server code may use as plain names.
+    Private Shared ReadOnly PgOnlyReserved As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "limit", "offset", "window", "returning", "analyse", "analyze", "array", "both", "leading", "trailing", "placing",
+        "variadic", "lateral", "symmetric", "asymmetric", "only", "do", "verbose", "freeze", "ilike", "similar", "notnull",
+        "concurrently", "overlaps", "binary", "collation", "localtime", "current_catalog", "deferrable", "initially", "tablesample"}
+    Private Shared ReadOnly PgReserved As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "all", "and", "any", "as", "asc", "authorization", "case", "cast", "check", "collate", "column", "constraint", "create", "cross",
+        "current_date", "current_time", "current_timestamp", "current_user", "default", "desc", "distinct", "else", "end", "except",
+        "false", "fetch", "for", "foreign", "from", "full", "grant", "group", "having", "in", "inner", "intersect", "into", "is",
+        "isnull", "join", "left", "like", "natural", "not", "null", "on", "or", "order", "outer", "primary", "references", "right",
+        "select", "session_user", "some", "table", "then", "to", "true", "union", "unique", "user", "using", "when", "where", "with"}
+    ' Functions the stand-in installs in schema dbo (some are keywords in PostgreSQL, so they go qualified).
+    Private Shared ReadOnly OwnFunctions As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "isnull", "getdate", "getutcdate", "sysdatetime", "len", "year", "month", "day", "datefromparts", "eomonth", "charindex",
+        "replicate", "space", "str", "isnumeric", "newid", "scope_identity", "object_id", "columnproperty", "datalength", "square"}
+
+    Private Shared ReadOnly NotFunctions As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "WITH", "IN", "AS", "ON", "AND", "OR", "NOT", "EXISTS", "VALUES", "INTO", "FROM", "WHERE", "SELECT", "JOIN", "THEN", "ELSE",
+        "WHEN", "OVER", "UNION", "ALL", "ANY", "SOME", "BY", "CASE", "IS", "LIKE", "BETWEEN", "TABLE", "KEY", "REFERENCES", "DEFAULT",
+        "CHECK", "INCLUDE", "TOP", "SET", "UPDATE", "INSERT", "DELETE", "USING", "OUTPUT", "RETURNS", "PERCENT", "APPLY", "TIES"}
+
+    Private Sub New(toks As List(Of Token), ctx As IRewriteContext)
+        Tl = toks : Me.Ctx = ctx
+    End Sub
+
+    Public Shared Function Rewrite(toks As List(Of Token), ctx As IRewriteContext) As Rewritten
+        Dim r As New Rewriter(toks, ctx)
+        r.Res.Sql = r.Statement()
+        Return r.Res
+    End Function
+
+#Region "Helpers"
+    Private Function Tok(i As Integer) As Token
+        If i >= 0 AndAlso i < Tl.Count Then Return Tl(i)
+        Return New Token(TokKind.Op, "", "", False)
+    End Function
+
+    ''' <summary>Index of the ")" that closes the "(" at i.</summary>
+    Private Function Match(i As Integer) As Integer
+        Dim d = 0
+        For j = i To Tl.Count - 1
+            If Tl(j).Kind = TokKind.Op Then
+                If Tl(j).Text = "(" Then d += 1
+                If Tl(j).Text = ")" Then d -= 1 : If d = 0 Then Return j
+            End If
+        Next
+        Return Tl.Count - 1
+    End Function
+
+    ''' <summary>Splits [a, b) at top-level commas (or at the given word).</summary>
+    Private Function Split(a As Integer, b As Integer, Optional sep As String = ",") As List(Of Integer())
+        Dim parts As New List(Of Integer())
+        Dim d = 0, s = a
+        For j = a To b - 1
+            If Tl(j).Kind = TokKind.Op AndAlso Tl(j).Text = "(" Then d += 1
+            If Tl(j).Kind = TokKind.Op AndAlso Tl(j).Text = ")" Then d -= 1
+            If d = 0 AndAlso Tl(j).Is_(sep) Then parts.Add({s, j}) : s = j + 1
+        Next
+        parts.Add({s, b})
+        Return parts
+    End Function
+
+    Private Function FindTop(a As Integer, b As Integer, ParamArray words() As String) As Integer
+        Dim d = 0
+        For j = a To b - 1
+            If Tl(j).Kind = TokKind.Op AndAlso Tl(j).Text = "(" Then d += 1
+            If Tl(j).Kind = TokKind.Op AndAlso Tl(j).Text = ")" Then d -= 1
+            If d = 0 AndAlso Tl(j).Kind = TokKind.Word AndAlso Tl(j).Is_(words) Then Return j
+        Next
+        Return -1
+    End Function
+
+    Public Function Ident(name As String, Optional quoted As Boolean = False) As String
+        Dim lower = name.ToLowerInvariant()
+        If Not lower.StartsWith("@") AndAlso Not lower.StartsWith("#") AndAlso Not Res.Spellings.ContainsKey(lower) Then Res.Spellings(lower) = name
+        If Regex.IsMatch(lower, "^[a-z_][a-z0-9_]*$") AndAlso Not PgOnlyReserved.Contains(lower) AndAlso Not (quoted AndAlso PgReserved.Contains(lower)) Then Return lower
+        Return """" & lower.Replace("""", """""") & """"
+    End Function
+
+    Private Shared Function IsTemp(t As Token) As Boolean
+        Return t.Kind = TokKind.Word AndAlso t.Text.StartsWith("#")
+    End Function
+
+    Private Shared Function CharType(name As String) As Boolean
+        Return {"char", "nchar", "varchar", "nvarchar", "text", "ntext", "sysname", "xml"}.Contains(name.ToLowerInvariant())
+    End Function
+
+    Private Shared Function DateType(name As String) As Boolean
+        Return {"datetime", "smalldatetime", "datetime2", "date", "datetimeoffset"}.Contains(name.ToLowerInvariant())
+    End Function
+#End Region
+
+#Region "Types"
+    ''' <summary>PostgreSQL type for a T-SQL type; table columns keep text case-insensitive (citext).</summary>
+    Public Shared Function PgType(name As String, args As String, inTable As Boolean) As String
+        Dim a = If(args, "").Trim()
+        Select Case name.ToLowerInvariant()
+            Case "int", "integer" : Return "integer"
+            Case "bigint" : Return "bigint"
+            Case "smallint", "tinyint" : Return "smallint"
+            Case "bit" : Return "boolean"
+            Case "decimal", "numeric", "dec" : Return If(a = "", "numeric(18,0)", "numeric(" & a & ")")
+            Case "money" : Return "numeric(19,4)"
+            Case "smallmoney" : Return "numeric(10,4)"
+            Case "float" : Return "double precision"
+            Case "real" : Return "real"
+            Case "datetime", "smalldatetime", "datetime2", "datetimeoffset" : Return "timestamp"
+            Case "date" : Return "date"
+            Case "time" : Return "time"
+            Case "char", "nchar", "varchar", "nvarchar"
+                If inTable Then Return "citext"
+                If a = "" OrElse a.ToLowerInvariant() = "max" Then Return "text"
+                Return If(name.ToLowerInvariant().EndsWith("varchar"), "varchar(", "char(") & a & ")"
+            Case "text", "ntext", "sysname", "xml", "sql_variant" : Return If(inTable, "citext", "text")
+            Case "uniqueidentifier" : Return "uuid"
+            Case "varbinary", "binary", "image", "timestamp", "rowversion" : Return "bytea"
+            Case Else : Return name.ToLowerInvariant()
+        End Select
+    End Function
+
+    ''' <summary>Type tokens [a, b) (name and optional (args)) as PostgreSQL text.</summary>
+    Private Function TypeAt(a As Integer, b As Integer, inTable As Boolean) As String
+        Dim args As String = ""
+        If b > a + 1 AndAlso Tok(a + 1).Text = "(" Then
+            args = String.Join("", Tl.GetRange(a + 2, Match(a + 1) - a - 2).Select(Function(x) x.Text))
+        End If
+        Return PgType(Tok(a).Value, args, inTable)
+    End Function
+#End Region
+
+#Region "Statements"
+    Private Function Statement() As String
+        Dim first = Tok(0).Upper
+        Select Case first
+            Case "SELECT", "WITH" : Res.Kind = "SELECT" : Return Range(0, Tl.Count)
+            Case "INSERT"
+                Res.Kind = "INSERT"
+                If Tok(1).Is_("INTO") Then Return Range(0, Tl.Count)
+                Return "insert into " & Range(1, Tl.Count)
+            Case "DELETE" : Res.Kind = "DELETE" : Return DeleteStmt()
+            Case "UPDATE" : Res.Kind = "UPDATE" : Return UpdateStmt()
+            Case "CREATE", "ALTER"
+                Res.IsDdl = True : Ddl = True
+                If Tok(1).Is_("TABLE") Then Return If(first = "CREATE", CreateTable(2, IsTemp(Tok(2))), AlterTable())
+                If FindTop(1, Math.Min(Tl.Count, 5), "INDEX") > 0 Then Return CreateIndex()
+                Return Range(0, Tl.Count)
+            Case "DROP", "TRUNCATE"
+                Res.IsDdl = True
+                Return Range(0, Tl.Count)
+            Case Else : Return Range(0, Tl.Count)
+        End Select
+    End Function
+
+    ''' <summary>CREATE TABLE name (...) from index a (the name); also DECLARE @t TABLE (...).</summary>
+    Public Function CreateTable(a As Integer, temp As Boolean) As String
+        Ddl = True
+        Dim p = a
+        While p < Tl.Count AndAlso Tok(p).Text <> "(" : p += 1 : End While
+        Dim name = Range(a, p)
+        Dim e = Match(p)
+        Dim defs As New List(Of String)
+        For Each part In Split(p + 1, e)
+            Dim d = ColumnOrConstraint(part(0), part(1))
+            If d <> "" Then defs.Add(d)
+        Next
+        Return "create " & If(temp, "temp ", "") & "table " & name & " (" & String.Join(", ", defs) & ")"
+    End Function
+
+    Private Function ColumnOrConstraint(a As Integer, b As Integer) As String
+        If a >= b Then Return ""
+        If Tok(a).Is_("CONSTRAINT", "PRIMARY", "UNIQUE", "FOREIGN", "CHECK", "INDEX") AndAlso Tok(a).Kind = TokKind.Word Then
+            If Tok(a).Is_("INDEX") Then Return ""
+            Return Range(a, b)
+        End If
+        If Tok(a + 1).Is_("AS") Then Return "" ' computed column
+        Dim sb As New StringBuilder(Ident(Tok(a).Value, Tok(a).Kind = TokKind.Quoted))
+        Dim k = a + 2
+        If Tok(k).Text = "(" Then k = Match(k) + 1
+        sb.Append(" ").Append(TypeAt(a + 1, k, True))
+        While k < b
+            Dim t = Tok(k)
+            If t.Is_("IDENTITY") Then
+                Dim seed = "1", inc = "1"
+                If Tok(k + 1).Text = "(" Then
+                    Dim m = Match(k + 1)
+                    Dim args = Split(k + 2, m)
+                    seed = Range(args(0)(0), args(0)(1))
+                    If args.Count > 1 Then inc = Range(args(1)(0), args(1)(1))
+                    k = m
+                End If
+                sb.Append(" generated by default as identity (start with " & seed & " increment by " & inc & ")")
+            ElseIf t.Is_("DEFAULT") Then
+                Dim e = k + 1
+                If Tok(e).Text = "(" Then e = Match(e) Else If Tok(e + 1).Text = "(" Then e = Match(e + 1)
+                sb.Append(" default " & Range(k + 1, e + 1))
+                k = e
+            ElseIf t.Is_("CONSTRAINT", "COLLATE") Then
+                k += 1
+            ElseIf t.Is_("ROWGUIDCOL", "SPARSE", "CLUSTERED", "NONCLUSTERED", "FILESTREAM") Then
+            ElseIf t.Is_("REFERENCES", "CHECK") Then
+                sb.Append(" " & Range(k, b)) : Exit While
+            Else
+                sb.Append(" " & Range(k, k + 1))
+            End If
+            k += 1
+        End While
+        Return sb.ToString()
+    End Function
+
+    Private Function AlterTable() As String
+        Dim addAt = FindTop(2, Tl.Count, "ADD")
+        Dim alterAt = FindTop(3, Tl.Count, "ALTER")
+        If addAt > 0 AndAlso Not Tok(addAt + 1).Is_("CONSTRAINT", "PRIMARY", "UNIQUE", "FOREIGN", "CHECK", "DEFAULT") Then
+            Dim cols = Split(addAt + 1, Tl.Count).Select(Function(p) "add column " & ColumnOrConstraint(p(0), p(1)))
+            Return "alter table " & Range(2, addAt) & " " & String.Join(", ", cols)
+        End If
+        If alterAt > 0 AndAlso Tok(alterAt + 1).Is_("COLUMN") Then
+            Dim col = Range(alterAt + 2, alterAt + 3)
+            Dim e = alterAt + 4
+            If Tok(e).Text = "(" Then e = Match(e) + 1
+            Dim s = "alter table " & Range(2, alterAt) & " alter column " & col & " type " & TypeAt(alterAt + 3, e, True)
+            If Tok(e).Is_("NOT") Then s &= ", alter column " & col & " set not null"
+            If Tok(e).Is_("NULL") Then s &= ", alter column " & col & " drop not null"
+            Return s
+        End If
+        Return Range(0, Tl.Count)
+    End Function
+
+    Private Function CreateIndex() As String
+        Dim ix = FindTop(1, Tl.Count, "INDEX")
+        Dim onAt = FindTop(ix, Tl.Count, "ON")
+        Dim open = onAt + 1
+        While open < Tl.Count AndAlso Tok(open).Text <> "(" : open += 1 : End While
+        Dim close = Match(open)
+        Dim unique = FindTop(1, ix, "UNIQUE") > 0
+        Dim table = Range(onAt + 1, open)
+        Dim name = Ident(table.Replace("dbo.", "").Trim(""""c) & "_" & Tok(ix + 1).Value, True)
+        Dim s = "create " & If(unique, "unique ", "") & "index " & name & " on " & table & " " & Range(open, close + 1)
+        Dim inc = FindTop(close, Tl.Count, "INCLUDE")
+        If inc > 0 Then s &= " include " & Range(inc + 1, Match(inc + 1) + 1)
+        Return s
+    End Function
+
+    ''' <summary>The real table that a target name (table or alias) stands for in the FROM list [a, b).</summary>
+    Private Function TargetTable(target As Token, a As Integer, b As Integer) As String
+        For j = a To b - 1
+            Dim k = j + 1
+            If Tok(k).Is_("AS") Then k += 1
+            If k < b AndAlso (Tl(j).Kind = TokKind.Word OrElse Tl(j).Kind = TokKind.Quoted) AndAlso (Tok(k).Kind = TokKind.Word OrElse Tok(k).Kind = TokKind.Quoted) _
+               AndAlso String.Equals(Tok(k).Value, target.Value, StringComparison.OrdinalIgnoreCase) AndAlso Not Tl(j).Is_("ON", "JOIN", "FROM", "AND", "OR", "=") Then
+                Return Range(j, j + 1)
+            End If
+        Next
+        Return Range(Tl.IndexOf(target), Tl.IndexOf(target) + 1)
+    End Function
+
+    Private Function DeleteStmt() As String
+        Dim t0 = If(Tok(1).Is_("FROM"), 2, 1)
+        If Tok(t0).Is_("TOP") Then t0 = If(Tok(t0 + 1).Text = "(", Match(t0 + 1) + 1, t0 + 2)
+        Dim from2 = FindTop(t0 + 1, Tl.Count, "FROM")
+        If from2 < 0 Then Return "delete from " & Range(t0, Tl.Count)
+        ' DELETE x FROM t x JOIN ... WHERE ...: the rows that the join finds go by their ctid.
+        Dim target = Tok(t0)
+        Dim endName = t0 + 1
+        While Tok(endName).Text = "." : endName += 2 : End While
+        target = Tok(endName - 1)
+        Return "delete from " & TargetTable(target, from2 + 1, Tl.Count) & " where ctid in (select " & Ident(target.Value, True) & ".ctid " & Range(from2, Tl.Count) & ")"
+    End Function
+
+    Private Function UpdateStmt() As String
+        Dim setAt = FindTop(1, Tl.Count, "SET")
+        If setAt < 0 Then Return Range(0, Tl.Count)
+        Dim t0 = 1
+        If Tok(1).Is_("TOP") Then t0 = If(Tok(2).Text = "(", Match(2) + 1, 3)
+        Dim fromAt = FindTop(setAt + 1, Tl.Count, "FROM")
+        Dim whereAt = FindTop(setAt + 1, Tl.Count, "WHERE")
+        Dim setEnd = If(fromAt > 0, fromAt, If(whereAt > 0, whereAt, Tl.Count))
+        Dim cols As New List(Of String), exprs As New List(Of String)
+        For Each p In Split(setAt + 1, setEnd)
+            Dim eq = p(0)
+            While eq < p(1) AndAlso Tok(eq).Text <> "=" : eq += 1 : End While
+            cols.Add(Range(eq - 1, eq))
+            exprs.Add(Range(eq + 1, p(1)))
+        Next
+        If fromAt < 0 Then
+            Return "update " & Range(t0, setAt) & " set " & String.Join(", ", cols.Select(Function(c, n) c & " = " & exprs(n))) & " " & Range(setEnd, Tl.Count)
+        End If
+        ' UPDATE x SET ... FROM t x JOIN ... WHERE ...: the new values are worked out by the join, row by ctid.
+        Dim target = Tok(setAt - 1)
+        Dim sel = String.Join(", ", exprs.Select(Function(e, n) "(" & e & ") as ixl_c" & n))
+        Return "update " & TargetTable(target, fromAt + 1, Tl.Count) & " as ixl_u set " & String.Join(", ", cols.Select(Function(c, n) c & " = ixl_q.ixl_c" & n)) &
+               " from (select " & Ident(target.Value, True) & ".ctid as ixl_ctid, " & sel & " " & Range(fromAt, Tl.Count) & ") ixl_q where ixl_u.ctid = ixl_q.ixl_ctid"
+    End Function
+#End Region
+
+#Region "Expressions"
+    ''' <summary>Rewrites tokens [a, b).</summary>
+    Public Function Range(a As Integer, b As Integer) As String
+        Dim sb As New StringBuilder
+        Dim depth = 0
+        Dim limits As New List(Of KeyValuePair(Of Integer, String))
+        Dim emit = Sub(s As String)
+                       If sb.Length > 0 Then sb.Append(" ")
+                       sb.Append(s)
+                   End Sub
+        Dim i = a
+        While i < b
+            Dim t = Tl(i)
+            Dim prev = If(i > a, Tl(i - 1), Nothing)
+            Select Case t.Kind
+                Case TokKind.Str
+                    If prev IsNot Nothing AndAlso prev.Is_("AS") AndAlso prev.Kind = TokKind.Word Then
+                        emit(Ident(t.Value, True))
+                    Else
+                        emit("'" & t.Value.Replace("'", "''") & "'")
+                    End If
+                Case TokKind.Num
+                    emit(t.Text)
+                Case TokKind.Quoted
+                    If Tok(i + 1).Text = "." AndAlso Tok(i + 2).Text = "." Then
+                        emit("dbo.") : i += 3 : Continue While
+                    End If
+                    If Tok(i + 1).Text = "." AndAlso Tok(i + 2).Is_("dbo") AndAlso Tok(i + 3).Text = "." Then i += 2 : Continue While
+                    If t.Value.StartsWith("@") AndAlso Ctx IsNot Nothing AndAlso Ctx.IsTableVar(t.Value) Then emit(Ident(t.Value, True)) : Exit Select
+                    emit(Ident(t.Value, True))
+                Case TokKind.Op
+                    Select Case t.Text
+                        Case "("
+                            ' (nolock) without WITH
+                            If Hints.Contains(Tok(i + 1).Text) AndAlso prev IsNot Nothing AndAlso (prev.Kind = TokKind.Word OrElse prev.Kind = TokKind.Quoted) AndAlso Not OwnFunctions.Contains(prev.Text) AndAlso Tok(i + 2).Text <> "(" Then
+                                i = Match(i) + 1 : Continue While
+                            End If
+                            depth += 1 : emit("(")
+                        Case ")"
+                            For n = limits.Count - 1 To 0 Step -1
+                                If limits(n).Key = depth Then emit("limit " & limits(n).Value) : limits.RemoveAt(n)
+                            Next
+                            depth -= 1 : emit(")")
+                        Case "!=" : emit("<>")
+                        Case "!<" : emit(">=")
+                        Case "!>" : emit("<=")
+                        Case "."
+                            sb.Append(".")
+                            Dim nx = Tok(i + 1)
+                            If i + 1 < b AndAlso (nx.Kind = TokKind.Word OrElse nx.Kind = TokKind.Quoted) Then
+                                sb.Append(If(nx.Kind = TokKind.Word AndAlso Regex.IsMatch(nx.Text, "^[A-Za-z_][A-Za-z0-9_]*$") AndAlso Not PgOnlyReserved.Contains(nx.Text), nx.Text.ToLowerInvariant(), Ident(nx.Value, True)))
+                                If nx.Kind = TokKind.Word Then Res.Spellings(nx.Text.ToLowerInvariant()) = nx.Text Else Ident(nx.Value, True)
+                                i += 2
+                            ElseIf i + 1 < b AndAlso nx.Text = "*" Then
+                                sb.Append("*") : i += 2
+                            Else
+                                i += 1
+                            End If
+                            Continue While
+                        Case Else : emit(t.Text)
+                    End Select
+                Case Else
+                    Dim up = t.Upper
+                    If up.StartsWith("@@") Then
+                        emit(If(Ctx Is Nothing, "null", Ctx.SysVar(up)))
+                    ElseIf up.StartsWith("@") Then
+                        If Ctx Is Nothing Then
+                            emit("null")
+                        ElseIf Ctx.IsTableVar(t.Text) Then
+                            emit(Ident(t.Text, True))
+                        Else
+                            emit(Ctx.VarRef(t.Text))
+                        End If
+                    ElseIf up.StartsWith("#") Then
+                        emit(Ident(t.Text, True))
+                    ElseIf up = "WITH" AndAlso Tok(i + 1).Text = "(" AndAlso Hints.Contains(Tok(i + 2).Text) Then
+                        i = Match(i + 1) + 1 : Continue While
+                    ElseIf Tok(i + 1).Text = "(" AndAlso Tok(i + 1).Kind = TokKind.Op AndAlso Not NotFunctions.Contains(up) Then
+                        Dim j = Match(i + 1)
+                        Dim done = True
+                        Select Case up
+                            Case "CAST", "TRY_CAST"
+                                Dim asAt = -1, d = 0
+                                For k = i + 2 To j - 1
+                                    If Tl(k).Text = "(" Then d += 1
+                                    If Tl(k).Text = ")" Then d -= 1
+                                    If d = 0 AndAlso Tl(k).Is_("AS") Then asAt = k
+                                Next
+                                emit("cast(" & Range(i + 2, asAt) & " as " & TypeAt(asAt + 1, j, False) & ")")
+                            Case "CONVERT", "TRY_CONVERT"
+                                Dim args = Split(i + 2, j)
+                                Dim ty = TypeAt(args(0)(0), args(0)(1), False)
+                                Dim expr = Range(args(1)(0), args(1)(1))
+                                If args.Count > 2 AndAlso CharType(Tok(args(0)(0)).Value) Then
+                                    emit("cast(dbo.ixl_fmt(" & expr & ", " & Range(args(2)(0), args(2)(1)) & ") as " & ty & ")")
+                                ElseIf args.Count > 2 AndAlso DateType(Tok(args(0)(0)).Value) Then
+                                    emit("cast(dbo.ixl_todate(" & expr & ", " & Range(args(2)(0), args(2)(1)) & ") as " & ty & ")")
+                                Else
+                                    emit("cast(" & expr & " as " & ty & ")")
+                                End If
+                            Case "DATEADD", "DATEDIFF", "DATEPART", "DATENAME"
+                                Dim args = Split(i + 2, j)
+                                Dim rest = String.Join(", ", args.Skip(1).Select(Function(p) Range(p(0), p(1))))
+                                emit("dbo." & t.Text.ToLowerInvariant() & "('" & Tok(i + 2).Value.Replace("'", "") & "', " & rest & ")")
+                            Case "IIF"
+                                Dim args = Split(i + 2, j)
+                                emit("(case when " & Range(args(0)(0), args(0)(1)) & " then " & Range(args(1)(0), args(1)(1)) & " else " & Range(args(2)(0), args(2)(1)) & " end)")
+                            Case Else
+                                done = False
+                        End Select
+                        Res.FuncNames.Add(t.Text.ToLowerInvariant())
+                        If done Then
+                            i = j + 1 : Continue While
+                        End If
+                        If OwnFunctions.Contains(t.Text) AndAlso Not (prev IsNot Nothing AndAlso prev.Text = ".") Then
+                            emit("dbo." & t.Text.ToLowerInvariant())
+                        ElseIf t.Kind = TokKind.Word AndAlso Regex.IsMatch(t.Text, "^[A-Za-z_][A-Za-z0-9_]*$") Then
+                            emit(t.Text.ToLowerInvariant())
+                        Else
+                            emit(Ident(t.Text, True))
+                        End If
+                    ElseIf up = "WITH" AndAlso Tok(i + 1).Text = "(" AndAlso Hints.Contains(Tok(i + 2).Text) Then
+                        i = Match(i + 1) + 1 : Continue While
+                    ElseIf up = "TOP" AndAlso prev IsNot Nothing AndAlso prev.Is_("SELECT", "DISTINCT", "ALL") Then
+                        Dim n As String
+                        If Tok(i + 1).Text = "(" Then
+                            Dim j = Match(i + 1)
+                            n = Range(i + 2, j) : i = j + 1
+                        Else
+                            n = Range(i + 1, i + 2) : i += 2
+                        End If
+                        If Tok(i).Is_("PERCENT") Then
+                            i += 1
+                        Else
+                            limits.Add(New KeyValuePair(Of Integer, String)(depth, n))
+                        End If
+                        If Tok(i).Is_("WITH") AndAlso Tok(i + 1).Is_("TIES") Then i += 2
+                        Continue While
+                    ElseIf up = "COLLATE" Then
+                        i += 2 : Continue While
+                    ElseIf Ddl AndAlso (up = "CLUSTERED" OrElse up = "NONCLUSTERED" OrElse ((up = "ASC" OrElse up = "DESC") AndAlso depth > 0)) Then
+                    ElseIf Ddl AndAlso up = "ON" AndAlso Tok(i + 1).Is_("PRIMARY") AndAlso Tok(i + 2).Text <> "(" Then
+                        i += 2 : Continue While
+                    ElseIf up = "INTO" AndAlso IsTemp(Tok(i + 1)) AndAlso Not (prev IsNot Nothing AndAlso prev.Is_("INSERT")) Then
+                        emit("into temp")
+                    ElseIf up = "DBO" AndAlso Tok(i + 1).Text = "." Then
+                        emit("dbo")
+                    ElseIf Tok(i + 1).Text = "." AndAlso Tok(i + 2).Text = "." Then
+                        emit("dbo.") : i += 3 : Continue While
+                    ElseIf Tok(i + 1).Text = "." AndAlso Tok(i + 2).Is_("dbo") AndAlso Tok(i + 3).Text = "." Then
+                        i += 2 : Continue While
+                    ElseIf Regex.IsMatch(t.Text, "^[A-Za-z_][A-Za-z0-9_$]*$") AndAlso Not PgOnlyReserved.Contains(t.Text) Then
+                        Dim lower = t.Text.ToLowerInvariant()
+                        If Not PgReserved.Contains(lower) AndAlso Not Res.Spellings.ContainsKey(lower) Then Res.Spellings(lower) = t.Text
+                        emit(lower)
+                    Else
+                        emit(Ident(t.Text, True))
+                    End If
+            End Select
+            i += 1
+        End While
+        For n = limits.Count - 1 To 0 Step -1
+            emit("limit " & limits(n).Value)
+        Next
+        Return sb.ToString()
+    End Function
+#End Region
+
+End Class
