@@ -146,3 +146,13 @@ CREATE VIEW dbo.ixl_tables AS
          CASE t.table_type WHEN 'VIEW' THEN 'VIEW' ELSE 'BASE TABLE' END::citext AS table_type
   FROM information_schema.tables t LEFT JOIN dbo.ixl_names n ON n.lname = t.table_name
   WHERE t.table_schema = 'dbo' AND t.table_name NOT LIKE 'ixl\_%';
+-- After rows were put in with their own IDs (SET IDENTITY_INSERT ... OFF, the seed) the identity counters go on from the highest.
+CREATE FUNCTION dbo.ixl_sync_identities() RETURNS void LANGUAGE plpgsql AS $$
+DECLARE r record;
+BEGIN
+  FOR r IN SELECT c.table_schema, c.table_name, c.column_name FROM information_schema.columns c
+           WHERE c.is_identity = 'YES' AND c.table_schema = 'dbo' LOOP
+    EXECUTE format('SELECT setval(pg_get_serial_sequence(%L, %L), coalesce((SELECT max(%I) FROM %I.%I), 0) + 1, false)',
+                   quote_ident(r.table_schema) || '.' || quote_ident(r.table_name), r.column_name, r.column_name, r.table_schema, r.table_name);
+  END LOOP;
+END $$;

@@ -86,6 +86,10 @@ Public Module Loader
                             Throw New Exception(Path.GetFileName(f) & ": " & ex.Message & vbLf & b, ex)
                         End Try
                     Next
+                    ' Rows the seed put in with their own IDs move the identity counters on.
+                    Using c As New NpgsqlCommand("select dbo.ixl_sync_identities()", pg)
+                        c.ExecuteNonQuery()
+                    End Using
                     Console.WriteLine("Loaded " & Path.GetFileName(f))
                 Next
             End Using

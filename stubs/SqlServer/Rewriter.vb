@@ -469,6 +469,9 @@ Public Class Rewriter
                         i += 2 : Continue While
                     ElseIf up = "INTO" AndAlso IsTemp(Tok(i + 1)) AndAlso Not (prev IsNot Nothing AndAlso prev.Is_("INSERT")) Then
                         emit("into temp")
+                    ElseIf up = "INFORMATION_SCHEMA" AndAlso Tok(i + 1).Text = "." AndAlso Tok(i + 2).Is_("COLUMNS", "TABLES") Then
+                        ' PostgreSQL's own views compare names by case; these compare as SQL Server does.
+                        emit("dbo.ixl_" & Tok(i + 2).Text.ToLowerInvariant()) : i += 3 : Continue While
                     ElseIf up = "DBO" AndAlso Tok(i + 1).Text = "." Then
                         emit("dbo")
                     ElseIf Tok(i + 1).Text = "." AndAlso Tok(i + 2).Text = "." Then

@@ -130,7 +130,9 @@ Public Class Runner
         Select Case first.Upper
             Case "DECLARE" : Declare_(toks)
             Case "SET"
-                If toks.Count > 2 AndAlso toks(1).Text.StartsWith("@") AndAlso Not toks(1).Text.StartsWith("@@") Then
+                If toks.Count > 3 AndAlso toks(1).Is_("IDENTITY_INSERT") AndAlso toks(toks.Count - 1).Is_("OFF") Then
+                    Execute("select dbo.ixl_sync_identities()", Nothing, False)
+                ElseIf toks.Count > 2 AndAlso toks(1).Text.StartsWith("@") AndAlso Not toks(1).Text.StartsWith("@@") Then
                     Dim v = GetVar(toks(1).Text)
                     Dim opAt = 2
                     Dim expr = toks.Skip(3).ToList()
@@ -412,7 +414,7 @@ Public Class Runner
         Dim s As String = Nothing
         If r IsNot Nothing AndAlso r.Spellings.TryGetValue(pgName, s) Then Return s
         If Names IsNot Nothing AndAlso Names.TryGet(pgName, s) Then Return s
-        If r IsNot Nothing AndAlso r.FuncNames.Contains(pgName) Then Return ""
+        If r IsNot Nothing AndAlso r.FuncNames.Contains(pgName) OrElse pgName.StartsWith("ixl_") Then Return ""
         If {"case", "coalesce", "count", "sum", "max", "min", "avg", "cast", "numeric", "int4", "text", "bool", "varchar", "timestamp"}.Contains(pgName) Then Return ""
         Return pgName
     End Function
