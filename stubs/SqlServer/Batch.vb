@@ -154,7 +154,7 @@ Public Class BatchParser
                             If first.Is_("UPDATE") AndAlso Not seenSet Then boundary = False : seenSet = True
                             If prev.Is_("DELETE", "UPDATE") Then boundary = False
                         Case "INSERT", "UPDATE", "DELETE"
-                            If prev.Is_("ON", "FOR", "AFTER", "OF") Then boundary = False
+                            If first.Is_("CREATE", "ALTER") AndAlso prev.Is_("ON", "FOR", "AFTER", "OF") Then boundary = False
                             If Not seenMain Then boundary = False : seenMain = True
                         Case "WITH"
                             If Tok(P + 1).Text = "(" OrElse prev.Is_(")") AndAlso Tok(P + 1).Is_("TIES") Then boundary = False

@@ -240,6 +240,19 @@ Public Class Rewriter
 
     Private Function AlterTable() As String
         Dim addAt = FindTop(2, Tl.Count, "ADD")
+        ' ADD CONSTRAINT name DEFAULT (x) FOR col, as SQL Server's scripts write defaults
+        Dim forAt = FindTop(2, Tl.Count, "FOR")
+        Dim defAt = FindTop(2, Tl.Count, "DEFAULT")
+        If addAt > 0 AndAlso defAt > addAt AndAlso forAt > defAt Then
+            Return "alter table " & Range(2, addAt) & " alter column " & Range(forAt + 1, forAt + 2) & " set default " & Range(defAt + 1, forAt)
+        End If
+        ' WITH CHECK / NOCHECK before ADD, and CHECK CONSTRAINT x (switching a constraint on) need nothing
+        If Tok(FindTop(2, Tl.Count, "WITH") + 1).Is_("CHECK", "NOCHECK") Then
+            Dim w = FindTop(2, Tl.Count, "WITH")
+            Tl.RemoveRange(w, 2)
+            addAt = FindTop(2, Tl.Count, "ADD")
+        End If
+        If FindTop(2, Tl.Count, "CHECK", "NOCHECK") > 0 AndAlso Tok(FindTop(2, Tl.Count, "CHECK", "NOCHECK") + 1).Is_("CONSTRAINT") AndAlso addAt < 0 Then Return "select 1 where false"
         Dim alterAt = FindTop(3, Tl.Count, "ALTER")
         If addAt > 0 AndAlso Not Tok(addAt + 1).Is_("CONSTRAINT", "PRIMARY", "UNIQUE", "FOREIGN", "CHECK", "DEFAULT") Then
             Dim cols = Split(addAt + 1, Tl.Count).Select(Function(p) "add column " & ColumnOrConstraint(p(0), p(1)))
@@ -399,7 +412,10 @@ Public Class Rewriter
                         End If
                     ElseIf up.StartsWith("#") Then
                         emit(Ident(t.Text, True))
-                    ElseIf up = "WITH" AndAlso Tok(i + 1).Text = "(" AndAlso Hints.Contains(Tok(i + 2).Text) Then
+                    ElseIf Ddl AndAlso (up = "CLUSTERED" OrElse up = "NONCLUSTERED" OrElse ((up = "ASC" OrElse up = "DESC") AndAlso depth > 0)) Then
+                    ElseIf Ddl AndAlso up = "ON" AndAlso String.Equals(Tok(i + 1).Value, "PRIMARY", StringComparison.OrdinalIgnoreCase) AndAlso Tok(i + 2).Text <> "(" Then
+                        i += 2 : Continue While
+                    ElseIf up = "WITH" AndAlso Tok(i + 1).Text = "(" AndAlso (Hints.Contains(Tok(i + 2).Text) OrElse Ddl) Then
                         i = Match(i + 1) + 1 : Continue While
                     ElseIf Tok(i + 1).Text = "(" AndAlso Tok(i + 1).Kind = TokKind.Op AndAlso Not NotFunctions.Contains(up) Then
                         Dim j = Match(i + 1)
@@ -463,9 +479,6 @@ Public Class Rewriter
                         If Tok(i).Is_("WITH") AndAlso Tok(i + 1).Is_("TIES") Then i += 2
                         Continue While
                     ElseIf up = "COLLATE" Then
-                        i += 2 : Continue While
-                    ElseIf Ddl AndAlso (up = "CLUSTERED" OrElse up = "NONCLUSTERED" OrElse ((up = "ASC" OrElse up = "DESC") AndAlso depth > 0)) Then
-                    ElseIf Ddl AndAlso up = "ON" AndAlso Tok(i + 1).Is_("PRIMARY") AndAlso Tok(i + 2).Text <> "(" Then
                         i += 2 : Continue While
                     ElseIf up = "INTO" AndAlso IsTemp(Tok(i + 1)) AndAlso Not (prev IsNot Nothing AndAlso prev.Is_("INSERT")) Then
                         emit("into temp")

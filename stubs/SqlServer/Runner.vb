@@ -169,7 +169,7 @@ Public Class Runner
                 Throw New SqlError(If(first.Is_("THROW") AndAlso nums.Count > 0, nums(0), 50000), If(msg Is Nothing, "", msg.Value), sev)
             Case "EXEC", "EXECUTE" : ExecProc(toks)
             Case "SELECT"
-                If toks.Count > 2 AndAlso toks(1).Text.StartsWith("@") AndAlso Not toks(1).Text.StartsWith("@@") AndAlso toks(2).Text = "=" Then
+                If AssignAt(toks, 1) OrElse (toks.Count > 4 AndAlso toks(1).Is_("TOP") AndAlso (AssignAt(toks, 3) OrElse AssignAt(toks, 5))) Then
                     SelectAssign(toks)
                 Else
                     Run(toks)
@@ -178,6 +178,11 @@ Public Class Runner
                 Run(toks)
         End Select
     End Sub
+
+    ''' <summary>@var = at index i (a SELECT that fills variables).</summary>
+    Private Shared Function AssignAt(toks As List(Of Token), i As Integer) As Boolean
+        Return toks.Count > i + 1 AndAlso toks(i).Text.StartsWith("@") AndAlso Not toks(i).Text.StartsWith("@@") AndAlso toks(i + 1).Text = "="
+    End Function
 
     Private Function GetVar(name As String) As Variable
         Dim v As Variable = Nothing
@@ -246,7 +251,7 @@ Public Class Runner
             Dim t = toks(i)
             If t.Text = "(" Then d += 1
             If t.Text = ")" Then d -= 1
-            If d = 0 AndAlso t.Text.StartsWith("@") AndAlso i + 1 < toks.Count AndAlso toks(i + 1).Text = "=" AndAlso (toks(i - 1).Text = "," OrElse i = 1) Then
+            If d = 0 AndAlso AssignAt(toks, i) AndAlso (toks(i - 1).Text = "," OrElse toks(i - 1).Is_("SELECT", "DISTINCT") OrElse (i >= 2 AndAlso toks(i - 2).Is_("TOP")) OrElse (toks(i - 1).Text = ")" AndAlso toks(1).Is_("TOP"))) Then
                 targets.Add(GetVar(t.Text))
                 i += 1
                 Continue For
