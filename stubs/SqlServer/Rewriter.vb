@@ -374,6 +374,17 @@ Public Class Rewriter
                             If Hints.Contains(Tok(i + 1).Text) AndAlso prev IsNot Nothing AndAlso (prev.Kind = TokKind.Word OrElse prev.Kind = TokKind.Quoted) AndAlso Not OwnFunctions.Contains(prev.Text) AndAlso Tok(i + 2).Text <> "(" Then
                                 i = Match(i) + 1 : Continue While
                             End If
+                            ' (SELECT x FROM ... FOR XML PATH('')) joins the x of all rows into one string
+                            If Tok(i + 1).Is_("SELECT") Then
+                                Dim close = Match(i)
+                                Dim forAt = FindTop(i + 1, close, "FOR")
+                                Dim fromAt = FindTop(i + 1, close, "FROM")
+                                If forAt > 0 AndAlso fromAt > 0 AndAlso Tok(forAt + 1).Is_("XML") Then
+                                    Dim selEnd = If(Tok(fromAt - 2).Is_("AS"), fromAt - 2, fromAt)
+                                    emit("(select string_agg(ixl_fx.ixl_x::text, '') from (select " & Range(i + 2, selEnd) & " as ixl_x " & Range(fromAt, forAt) & ") ixl_fx)")
+                                    i = close + 1 : Continue While
+                                End If
+                            End If
                             depth += 1 : emit("(")
                         Case ")"
                             For n = limits.Count - 1 To 0 Step -1
