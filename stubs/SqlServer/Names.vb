@@ -8,13 +8,15 @@ Public Class NameCatalog
 
     Public Shared Function ForDatabase(db As String, pg As NpgsqlConnection) As NameCatalog
         SyncLock Catalogs
+            ' Read again at each login: the loader may have added names since.
             Dim c As NameCatalog = Nothing
-            If Catalogs.TryGetValue(db, c) Then Return c
-            c = New NameCatalog
+            If Not Catalogs.TryGetValue(db, c) Then c = New NameCatalog
             Using cm As New NpgsqlCommand("select lname, name from dbo.ixl_names", pg)
                 Try
                     Using rd = cm.ExecuteReader()
-                        While rd.Read() : c.Map(rd.GetString(0)) = rd.GetString(1) : End While
+                        SyncLock c.Map
+                            While rd.Read() : c.Map(rd.GetString(0)) = rd.GetString(1) : End While
+                        End SyncLock
                     End Using
                 Catch ex As PostgresException
                 End Try

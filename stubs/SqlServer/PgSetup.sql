@@ -131,6 +131,7 @@ CREATE FUNCTION dbo.columnproperty(id integer, col text, prop text) RETURNS inte
     FROM pg_attribute a WHERE a.attrelid = id::oid AND a.attname = lower(col)) END $$;
 -- Original spellings of the names that DDL through the stand-in created.
 CREATE TABLE dbo.ixl_names (lname text PRIMARY KEY, name text NOT NULL);
+CREATE TABLE dbo.ixl_loaded (file text PRIMARY KEY, loaded timestamp DEFAULT clock_timestamp());
 CREATE VIEW dbo.ixl_columns AS
   SELECT c.table_catalog::citext AS table_catalog, 'dbo'::citext AS table_schema,
          coalesce(t.name, c.table_name)::citext AS table_name, coalesce(n.name, c.column_name)::citext AS column_name,

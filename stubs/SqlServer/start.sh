@@ -32,7 +32,7 @@ fi
 
 [ -f "$ROOT/bin/SqlServer.exe" ] || dotnet build "$ROOT/stubs/SqlServer/SqlServer.vbproj" -nologo -v q
 PG="Host=127.0.0.1;Port=$PG_PORT;Username=postgres"
-# db/ goes in only when the database is new (the loader checks).
+# A new database gets made and db/ loaded; files added to db/ later go in on the next start.
 mono "$ROOT/bin/SqlServer.exe" --pg "$PG" --database "$DB" --load "$ROOT/db"
 
 PIDFILE="$PG_DATA/sqlserver.pid"
