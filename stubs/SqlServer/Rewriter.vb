@@ -455,6 +455,8 @@ Public Class Rewriter
                                 Dim args = Split(i + 2, j)
                                 Dim rest = String.Join(", ", args.Skip(1).Select(Function(p) Range(p(0), p(1))))
                                 emit("dbo." & t.Text.ToLowerInvariant() & "('" & Tok(i + 2).Value.Replace("'", "") & "', " & rest & ")")
+                            Case "CHAR", "NCHAR"
+                                emit("chr(" & Range(i + 2, j) & ")")
                             Case "IIF"
                                 Dim args = Split(i + 2, j)
                                 emit("(case when " & Range(args(0)(0), args(0)(1)) & " then " & Range(args(1)(0), args(1)(1)) & " else " & Range(args(2)(0), args(2)(1)) & " end)")

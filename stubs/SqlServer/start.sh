@@ -27,7 +27,7 @@ if [ ! -f "$PG_DATA/PG_VERSION" ]; then
 fi
 if ! $AS_PG "$PG_BIN/pg_ctl" -D "$PG_DATA" status >/dev/null 2>&1; then
     $AS_PG "$PG_BIN/pg_ctl" -D "$PG_DATA" -l "$PG_DATA/pg.log" -w -t 60 \
-        -o "-h 127.0.0.1 -p $PG_PORT -k /tmp" start >/dev/null
+        -o "-h 127.0.0.1 -p $PG_PORT -k /tmp -c max_connections=400" start >/dev/null
 fi
 
 [ -f "$ROOT/bin/SqlServer.exe" ] || dotnet build "$ROOT/stubs/SqlServer/SqlServer.vbproj" -nologo -v q
