@@ -133,7 +133,7 @@ Public Class Session
         If database = "" Then database = "master"
         Dim user = field(40)
         Try
-            Pg = New NpgsqlConnection(PgBase & ";Database=" & database.ToLowerInvariant() & ";Application Name=sqlserver-stand-in:" & user & ";Enlist=false;Max Pool Size=390")
+            Pg = New NpgsqlConnection(PgBase & ";Database=" & database.ToLowerInvariant() & ";Application Name=sqlserver-stand-in:" & user & ";Enlist=false;Maximum Pool Size=390")
             Pg.Open()
             Names = NameCatalog.ForDatabase(database.ToLowerInvariant(), Pg)
         Catch ex As Exception
