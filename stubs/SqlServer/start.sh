@@ -25,9 +25,14 @@ mkdir -p "$PG_DATA"
 if [ ! -f "$PG_DATA/PG_VERSION" ]; then
     $AS_PG "$PG_BIN/initdb" -D "$PG_DATA" -U postgres -A trust -E UTF8 --locale=C.UTF-8 >/dev/null
 fi
-if ! $AS_PG "$PG_BIN/pg_ctl" -D "$PG_DATA" status >/dev/null 2>&1; then
+# alive PID: a running process, not a zombie left by a killed server
+alive() { [ -n "$1" ] && [ -d "/proc/$1" ] && ! grep -q '^State:[[:space:]]*Z' "/proc/$1/status" 2>/dev/null; }
+if ! "$PG_BIN/pg_isready" -q -h 127.0.0.1 -p "$PG_PORT"; then
+    if [ -f "$PG_DATA/postmaster.pid" ] && ! alive "$(head -1 "$PG_DATA/postmaster.pid")"; then
+        rm -f "$PG_DATA/postmaster.pid"
+    fi
     $AS_PG "$PG_BIN/pg_ctl" -D "$PG_DATA" -l "$PG_DATA/pg.log" -w -t 60 \
-        -o "-h 127.0.0.1 -p $PG_PORT -k /tmp -c max_connections=400" start >/dev/null
+        -o "-h 127.0.0.1 -p $PG_PORT -k '' -c max_connections=400" start >/dev/null
 fi
 
 [ -f "$ROOT/bin/SqlServer.exe" ] || dotnet build "$ROOT/stubs/SqlServer/SqlServer.vbproj" -nologo -v q
@@ -36,7 +41,7 @@ PG="Host=127.0.0.1;Port=$PG_PORT;Username=postgres"
 mono "$ROOT/bin/SqlServer.exe" --pg "$PG" --database "$DB" --load "$ROOT/db"
 
 PIDFILE="$PG_DATA/sqlserver.pid"
-if [ -f "$PIDFILE" ] && kill -0 "$(cat "$PIDFILE")" 2>/dev/null; then
+if [ -f "$PIDFILE" ] && alive "$(cat "$PIDFILE")"; then
     echo "SQL Server stand-in already running (pid $(cat "$PIDFILE"))"
 else
     nohup mono "$ROOT/bin/SqlServer.exe" --pg "$PG" --port "$SQL_PORT" >"$PG_DATA/sqlserver.log" 2>&1 </dev/null &
