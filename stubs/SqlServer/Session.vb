@@ -21,6 +21,7 @@ Public Class Session
     Private InProc As Boolean
     Private TranId As Long
     Private ReadOnly Prepared As New Dictionary(Of Integer, String())
+    Private LastHandle As Integer
     Private Shared NextTran As Long = 0
 
     Public Sub New(client As TcpClient, pgBase As String)
@@ -218,12 +219,12 @@ Public Class Session
             Case "10", "sp_executesql"
                 RunSql(CStr(pars(0).Value), pars.Skip(2))
             Case "13", "sp_prepexec"
-                Dim h = Prepared.Count + 1
+                LastHandle += 1 : Dim h = LastHandle
                 Prepared(h) = {CStr(pars(2).Value)}
                 ReturnInt(0, pars(0).Name, h)
                 RunSql(CStr(pars(2).Value), pars.Skip(3))
             Case "11", "sp_prepare"
-                Dim h = Prepared.Count + 1
+                LastHandle += 1 : Dim h = LastHandle
                 Prepared(h) = {CStr(pars(2).Value)}
                 ReturnInt(0, pars(0).Name, h)
                 Out.U8(&H79) : Out.I32(0) : Out.Done(&HFE, 0, 0, 0, Wide)
