@@ -91,6 +91,11 @@ Public Module Loader
                     Using c As New NpgsqlCommand("begin", pg) : c.ExecuteNonQuery() : End Using
                     For Each b In Regex.Split(File.ReadAllText(f), "^\s*GO\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
                         If b.Trim() = "" Then Continue For
+                        ' A batch that starts with the line "-- PostgreSQL" is PostgreSQL already (functions that stand for stored procedures).
+                        If b.TrimStart().StartsWith("-- PostgreSQL", StringComparison.OrdinalIgnoreCase) Then
+                            Using c As New NpgsqlCommand(b, pg) : c.ExecuteNonQuery() : End Using
+                            Continue For
+                        End If
                         Try
                             Dim run As New Runner(pg, Nothing, names, New SessionState)
                             run.RunBatch(b)

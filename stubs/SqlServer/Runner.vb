@@ -282,7 +282,7 @@ Public Class Runner
         Dim nameEnd = p + 1
         While nameEnd + 1 < toks.Count AndAlso toks(nameEnd).Text = "." : nameEnd += 2 : End While
         Dim procName = toks(nameEnd - 1).Value.ToLowerInvariant()
-        Dim q As New List(Of Token) From {W("SELECT"), W("*"), W("FROM"), New Token(TokKind.Quoted, "[" & procName & "]", procName, True), O("(")}
+        Dim q As New List(Of Token) From {W("SELECT"), O("*"), W("FROM"), New Token(TokKind.Quoted, "[" & procName & "]", procName, True), O("(")}
         Dim args = toks.Skip(nameEnd).ToList()
         For i = 0 To args.Count - 1
             If args(i).Text.StartsWith("@") AndAlso i + 1 < args.Count AndAlso args(i + 1).Text = "=" Then
@@ -293,9 +293,17 @@ Public Class Runner
             End If
         Next
         q.Add(O(")"))
-        Dim exists = Execute("select count(*) from pg_proc where proname = '" & procName.Replace("'", "''") & "'", Nothing, True)
-        If Convert.ToInt64(exists(0)(0)) = 0 Then Throw New SqlError(2812, "Could not find stored procedure '" & toks(nameEnd - 1).Value & "'.")
-        Run(q)
+        Params = New List(Of Variable) From {New Variable With {.Name = "@proc", .SqlType = "nvarchar", .Value = procName}}
+        Dim found = Execute("select count(*), coalesce(bool_and(prorettype = 'void'::regtype), false) from pg_proc where proname = @p1", Nothing, True)
+        If Convert.ToInt64(found(0)(0)) = 0 Then Throw New SqlError(2812, "Could not find stored procedure '" & toks(nameEnd - 1).Value & "'.")
+        If CBool(found(0)(1)) Then
+            ' a procedure that returns nothing: SELECT name(args)
+            q.RemoveRange(1, 2)
+            Run(q, True)
+            Sink?.Done("OTHER", 0)
+        Else
+            Run(q)
+        End If
     End Sub
 
 #Region "Transactions"
