@@ -4,26 +4,31 @@ Imports Npgsql
 
 Public Class NameCatalog
     Private ReadOnly Map As New Dictionary(Of String, String)
+    Private Loaded As Long = -1
     Private Shared ReadOnly Catalogs As New Dictionary(Of String, NameCatalog)
 
+    ''' <summary>The catalogue of a database, read again when the loader (another process) added names.</summary>
     Public Shared Function ForDatabase(db As String, pg As NpgsqlConnection) As NameCatalog
+        Dim c As NameCatalog = Nothing
         SyncLock Catalogs
-            ' Read again at each login: the loader may have added names since.
-            Dim c As NameCatalog = Nothing
-            If Not Catalogs.TryGetValue(db, c) Then c = New NameCatalog
-            Using cm As New NpgsqlCommand("select lname, name from dbo.ixl_names", pg)
-                Try
-                    Using rd = cm.ExecuteReader()
-                        SyncLock c.Map
-                            While rd.Read() : c.Map(rd.GetString(0)) = rd.GetString(1) : End While
-                        End SyncLock
-                    End Using
-                Catch ex As PostgresException
-                End Try
-            End Using
-            Catalogs(db) = c
-            Return c
+            If Not Catalogs.TryGetValue(db, c) Then c = New NameCatalog : Catalogs(db) = c
         End SyncLock
+        Try
+            Using cm As New NpgsqlCommand("select count(*) from dbo.ixl_names", pg)
+                Dim n = CLng(cm.ExecuteScalar())
+                If n = c.Loaded Then Return c
+                cm.CommandText = "select lname, name from dbo.ixl_names"
+                Using rd = cm.ExecuteReader()
+                    SyncLock c.Map
+                        While rd.Read() : c.Map(rd.GetString(0)) = rd.GetString(1) : End While
+                        c.Loaded = n
+                    End SyncLock
+                End Using
+            End Using
+        Catch ex As PostgresException
+            ' a database that the loader did not make has no catalogue
+        End Try
+        Return c
     End Function
 
     Public Function TryGet(lname As String, ByRef name As String) As Boolean
