@@ -493,8 +493,10 @@ Public Class Rewriter
                         Continue While
                     ElseIf up = "COLLATE" Then
                         i += 2 : Continue While
-                    ElseIf up = "INTO" AndAlso IsTemp(Tok(i + 1)) AndAlso Not (prev IsNot Nothing AndAlso prev.Is_("INSERT")) Then
-                        emit("into temp")
+                    ElseIf up = "INTO" AndAlso Tok(0).Is_("SELECT") AndAlso Not (prev IsNot Nothing AndAlso prev.Is_("INSERT")) Then
+                        ' SELECT ... INTO makes a table: its names are kept like those of CREATE TABLE
+                        Res.IsDdl = True
+                        emit(If(IsTemp(Tok(i + 1)), "into temp", "into"))
                     ElseIf up = "INFORMATION_SCHEMA" AndAlso Tok(i + 1).Text = "." AndAlso Tok(i + 2).Is_("COLUMNS", "TABLES") Then
                         ' PostgreSQL's own views compare names by case; these compare as SQL Server does.
                         emit("dbo.ixl_" & Tok(i + 2).Text.ToLowerInvariant()) : i += 3 : Continue While
