@@ -161,3 +161,17 @@ END $$;
 CREATE FUNCTION dbo.round(double precision, integer) RETURNS double precision LANGUAGE sql IMMUTABLE AS 'SELECT round($1::numeric, $2)::double precision';
 CREATE FUNCTION dbo.round(numeric, integer, integer) RETURNS numeric LANGUAGE sql IMMUTABLE AS 'SELECT CASE WHEN $3 = 0 THEN round($1, $2) ELSE trunc($1, $2) END';
 CREATE FUNCTION dbo.round(double precision, integer, integer) RETURNS double precision LANGUAGE sql IMMUTABLE AS 'SELECT dbo.round($1::numeric, $2, $3)::double precision';
+-- text meets numbers as SQL Server converts: '007' = 7, and LIKE on a number compares its text
+CREATE FUNCTION dbo.ixl_txteqnum(citext, numeric) RETURNS boolean LANGUAGE sql IMMUTABLE AS
+  $$SELECT CASE WHEN $1::text ~ '^\s*[-+]?[0-9]*\.?[0-9]+\s*$' THEN trim($1::text)::numeric = $2 ELSE false END$$;
+CREATE FUNCTION dbo.ixl_numeqtxt(numeric, citext) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT dbo.ixl_txteqnum($2, $1)';
+CREATE FUNCTION dbo.ixl_txtnenum(citext, numeric) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT NOT dbo.ixl_txteqnum($1, $2)';
+CREATE FUNCTION dbo.ixl_numnetxt(numeric, citext) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT NOT dbo.ixl_txteqnum($2, $1)';
+CREATE OPERATOR dbo.= (LEFTARG = citext, RIGHTARG = numeric, FUNCTION = dbo.ixl_txteqnum, COMMUTATOR = =);
+CREATE OPERATOR dbo.= (LEFTARG = numeric, RIGHTARG = citext, FUNCTION = dbo.ixl_numeqtxt, COMMUTATOR = =);
+CREATE OPERATOR dbo.<> (LEFTARG = citext, RIGHTARG = numeric, FUNCTION = dbo.ixl_txtnenum, COMMUTATOR = <>);
+CREATE OPERATOR dbo.<> (LEFTARG = numeric, RIGHTARG = citext, FUNCTION = dbo.ixl_numnetxt, COMMUTATOR = <>);
+CREATE FUNCTION dbo.ixl_numlike(numeric, text) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT $1::text LIKE $2';
+CREATE FUNCTION dbo.ixl_numnotlike(numeric, text) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT $1::text NOT LIKE $2';
+CREATE OPERATOR dbo.~~ (LEFTARG = numeric, RIGHTARG = text, FUNCTION = dbo.ixl_numlike);
+CREATE OPERATOR dbo.!~~ (LEFTARG = numeric, RIGHTARG = text, FUNCTION = dbo.ixl_numnotlike);
