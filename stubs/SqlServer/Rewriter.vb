@@ -322,9 +322,10 @@ Public Class Rewriter
         Dim cols As New List(Of String), exprs As New List(Of String)
         For Each p In Split(setAt + 1, setEnd)
             Dim eq = p(0)
-            While eq < p(1) AndAlso Tok(eq).Text <> "=" : eq += 1 : End While
+            While eq < p(1) AndAlso Tok(eq).Text <> "=" AndAlso Tok(eq).Text <> "+=" AndAlso Tok(eq).Text <> "-=" : eq += 1 : End While
             cols.Add(Range(eq - 1, eq))
-            exprs.Add(Range(eq + 1, p(1)))
+            ' SET a += x is SET a = a + x
+            exprs.Add(If(Tok(eq).Text.Length = 2, cols.Last() & " " & Tok(eq).Text.Substring(0, 1) & " ", "") & Range(eq + 1, p(1)))
         Next
         If fromAt < 0 Then
             Return "update " & Range(t0, setAt) & " set " & String.Join(", ", cols.Select(Function(c, n) c & " = " & exprs(n))) & " " & Range(setEnd, Tl.Count)
@@ -371,7 +372,7 @@ Public Class Rewriter
                     Select Case t.Text
                         Case "("
                             ' (nolock) without WITH
-                            If Hints.Contains(Tok(i + 1).Text) AndAlso prev IsNot Nothing AndAlso (prev.Kind = TokKind.Word OrElse prev.Kind = TokKind.Quoted) AndAlso Not OwnFunctions.Contains(prev.Text) AndAlso Tok(i + 2).Text <> "(" Then
+                            If Hints.Contains(Tok(i + 1).Text) AndAlso Not Tok(i + 1).Is_("INDEX") AndAlso prev IsNot Nothing AndAlso (prev.Kind = TokKind.Word OrElse prev.Kind = TokKind.Quoted) AndAlso Not OwnFunctions.Contains(prev.Text) AndAlso Tok(i + 2).Text <> "(" Then
                                 i = Match(i) + 1 : Continue While
                             End If
                             ' (SELECT x FROM ... FOR XML PATH('')) joins the x of all rows into one string
