@@ -58,8 +58,17 @@ Public Module Loader
                 isNew = CLng(c.ExecuteScalar()) = 0
             End Using
             If isNew Then
-                Using c As New NpgsqlCommand("create database " & quoted & " template template0 encoding 'UTF8'; " &
-                                             "alter database " & quoted & " set search_path = dbo, public; " &
+                ' Czech sort order (ch after h, Š after S), as the Czech collation of SQL Server sorts
+                Try
+                    Using c As New NpgsqlCommand("create database " & quoted & " template template0 encoding 'UTF8' locale_provider icu icu_locale 'cs-CZ' locale 'C.UTF-8'", adm)
+                        c.ExecuteNonQuery()
+                    End Using
+                Catch ex As PostgresException
+                    Using c As New NpgsqlCommand("create database " & quoted & " template template0 encoding 'UTF8'", adm)
+                        c.ExecuteNonQuery()
+                    End Using
+                End Try
+                Using c As New NpgsqlCommand("alter database " & quoted & " set search_path = dbo, public; " &
                                              "alter database " & quoted & " set datestyle = 'ISO, DMY'", adm)
                     c.ExecuteNonQuery()
                 End Using
