@@ -348,10 +348,28 @@ Public Class Rewriter
                        If sb.Length > 0 Then sb.Append(" ")
                        sb.Append(s)
                    End Sub
+        ' ORDER BY clauses open at a depth, and whether their current item is DESC: SQL Server
+        ' sorts NULL first going up, PostgreSQL last, so each item gets its NULLS place.
+        Dim orders As New Dictionary(Of Integer, Boolean)
+        Dim closeItem = Sub(d As Integer, last As Boolean)
+                            If Not orders.ContainsKey(d) Then Return
+                            emit(If(orders(d), "nulls last", "nulls first"))
+                            If last Then orders.Remove(d) Else orders(d) = False
+                        End Sub
         Dim i = a
         While i < b
             Dim t = Tl(i)
             Dim prev = If(i > a, Tl(i - 1), Nothing)
+            If t.Kind = TokKind.Word AndAlso orders.ContainsKey(depth) Then
+                If t.Is_("DESC") Then orders(depth) = True
+                If t.Is_("OFFSET", "FOR", "UNION", "EXCEPT", "INTERSECT", "ROWS", "RANGE", "LIMIT") Then closeItem(depth, True)
+            ElseIf t.Kind = TokKind.Op AndAlso orders.ContainsKey(depth) Then
+                If t.Text = "," Then closeItem(depth, False)
+                If t.Text = ")" Then closeItem(depth, True)
+            End If
+            If t.Is_("ORDER") AndAlso Tok(i + 1).Is_("BY") AndAlso Not Ddl Then
+                emit("order by") : orders(depth) = False : i += 2 : Continue While
+            End If
             Select Case t.Kind
                 Case TokKind.Str
                     If prev IsNot Nothing AndAlso prev.Is_("AS") AndAlso prev.Kind = TokKind.Word Then
@@ -517,6 +535,7 @@ Public Class Rewriter
             End Select
             i += 1
         End While
+        closeItem(0, True)
         For n = limits.Count - 1 To 0 Step -1
             emit("limit " & limits(n).Value)
         Next
