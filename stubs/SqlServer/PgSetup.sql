@@ -34,8 +34,11 @@ CREATE FUNCTION dbo.isnull(anycompatible, anycompatible) RETURNS anycompatible L
 CREATE FUNCTION dbo.isnull(boolean, integer) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, $2 <> 0)';
 
 -- dates
-CREATE FUNCTION dbo.getdate() RETURNS timestamp LANGUAGE sql VOLATILE AS 'SELECT clock_timestamp()::timestamp(3)';
-CREATE FUNCTION dbo.getutcdate() RETURNS timestamp LANGUAGE sql VOLATILE AS 'SELECT (clock_timestamp() AT TIME ZONE ''UTC'')::timestamp(3)';
+-- datetime keeps 1/300 seconds: getdate() stays on that grid, so what it stored compares equal when read back
+CREATE FUNCTION dbo.ixl_datetime(t timestamp) RETURNS timestamp LANGUAGE sql IMMUTABLE AS
+  $$SELECT (date_trunc('second', t) + round(extract(microseconds FROM t)::numeric % 1000000 * 3 / 10000) * interval '1 millisecond' / 0.3)::timestamp(3)$$;
+CREATE FUNCTION dbo.getdate() RETURNS timestamp LANGUAGE sql VOLATILE AS 'SELECT dbo.ixl_datetime(clock_timestamp()::timestamp)';
+CREATE FUNCTION dbo.getutcdate() RETURNS timestamp LANGUAGE sql VOLATILE AS 'SELECT dbo.ixl_datetime((clock_timestamp() AT TIME ZONE ''UTC'')::timestamp)';
 CREATE FUNCTION dbo.sysdatetime() RETURNS timestamp LANGUAGE sql VOLATILE AS 'SELECT clock_timestamp()::timestamp';
 CREATE FUNCTION dbo.ixl_part(p text) RETURNS text LANGUAGE sql IMMUTABLE AS $$
   SELECT CASE lower(p)

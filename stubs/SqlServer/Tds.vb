@@ -202,7 +202,8 @@ Public Class TdsReader
     Private Function ReadDateTime8() As DateTime
         Dim days = I32()
         Dim ticks300 = U32()
-        Return New DateTime(1900, 1, 1).AddDays(days).AddTicks(CLng(Math.Round(ticks300 * 10000000.0R / 300)))
+        ' to whole milliseconds, as SQL Server shows a datetime: what the stand-in stores reads back equal
+        Return New DateTime(1900, 1, 1).AddDays(days).AddMilliseconds(Math.Round(ticks300 * 10.0R / 3))
     End Function
 
     Private Function ReadDateTime4() As DateTime
