@@ -166,6 +166,8 @@ Public Class Runner
                 Dim msg = toks.FirstOrDefault(Function(x) x.Kind = TokKind.Str)
                 Dim nums = toks.Where(Function(x) x.Kind = TokKind.Num).Select(Function(x) CInt(Val(x.Text))).ToList()
                 Dim sev = If(first.Is_("RAISERROR") AndAlso nums.Count > 0, nums(0), 16)
+                If sev <= 10 Then Exit Select ' a message only, the batch goes on
+                If first.Is_("THROW") AndAlso msg Is Nothing AndAlso Session.LastError IsNot Nothing Then Throw Session.LastError
                 Throw New SqlError(If(first.Is_("THROW") AndAlso nums.Count > 0, nums(0), 50000), If(msg Is Nothing, "", msg.Value), sev)
             Case "EXEC", "EXECUTE" : ExecProc(toks)
             Case "SELECT"
