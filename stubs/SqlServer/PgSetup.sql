@@ -178,3 +178,13 @@ CREATE FUNCTION dbo.ixl_numlike(numeric, text) RETURNS boolean LANGUAGE sql IMMU
 CREATE FUNCTION dbo.ixl_numnotlike(numeric, text) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT $1::text NOT LIKE $2';
 CREATE OPERATOR dbo.~~ (LEFTARG = numeric, RIGHTARG = text, FUNCTION = dbo.ixl_numlike);
 CREATE OPERATOR dbo.!~~ (LEFTARG = numeric, RIGHTARG = text, FUNCTION = dbo.ixl_numnotlike);
+-- isnull(x, '') gives what '' converts to in x's type (0, 1900-01-01 ...), as on SQL Server
+CREATE FUNCTION dbo.ixl_isnull_empty(text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, '''')';
+CREATE FUNCTION dbo.ixl_isnull_empty(citext) RETURNS citext LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, '''')';
+CREATE FUNCTION dbo.ixl_isnull_empty(smallint) RETURNS smallint LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, 0::smallint)';
+CREATE FUNCTION dbo.ixl_isnull_empty(integer) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, 0)';
+CREATE FUNCTION dbo.ixl_isnull_empty(bigint) RETURNS bigint LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, 0)';
+CREATE FUNCTION dbo.ixl_isnull_empty(numeric) RETURNS numeric LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, 0)';
+CREATE FUNCTION dbo.ixl_isnull_empty(double precision) RETURNS double precision LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, 0)';
+CREATE FUNCTION dbo.ixl_isnull_empty(boolean) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, false)';
+CREATE FUNCTION dbo.ixl_isnull_empty(timestamp) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, ''1900-01-01'')';

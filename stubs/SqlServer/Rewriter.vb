@@ -475,6 +475,13 @@ Public Class Rewriter
                                 Dim args = Split(i + 2, j)
                                 Dim rest = String.Join(", ", args.Skip(1).Select(Function(p) Range(p(0), p(1))))
                                 emit("dbo." & t.Text.ToLowerInvariant() & "('" & Tok(i + 2).Value.Replace("'", "") & "', " & rest & ")")
+                            Case "ISNULL"
+                                Dim args = Split(i + 2, j)
+                                If args.Count = 2 AndAlso args(1)(1) - args(1)(0) = 1 AndAlso Tok(args(1)(0)).Kind = TokKind.Str AndAlso Tok(args(1)(0)).Value = "" Then
+                                    emit("dbo.ixl_isnull_empty(" & Range(args(0)(0), args(0)(1)) & ")")
+                                Else
+                                    done = False
+                                End If
                             Case "CHAR", "NCHAR"
                                 emit("chr(" & Range(i + 2, j) & ")")
                             Case "IIF"
