@@ -360,12 +360,12 @@ Public Class IxleZaGrid
     Public Property iParentColumn As String = ""
     Public Property iChildColumn As String = ""
     Public Property CommandTimeout As Integer = 600
+    ''' <summary>Po novém načtení se znovu vyberou řádky se stejnými ID.</summary>
     Public Property HoldSelection As Boolean = True
+    ''' <summary>Načítání je pozastaveno; LoadData nic nenačte.</summary>
     Public Property IsSuspended As Boolean = False
     ''' <summary>Po načtení jsou sloupce dat jen pro čtení.</summary>
     Public Property SetDataReadOnly As Boolean = True
-    Public Property AutoClipboard As Boolean = True
-    Public Property DefaultClipboardColumn As String = ""
     Public Property ProgressIndicator As ProgressIndicatorType = ProgressIndicatorType.Standard
 
     Public Property ApprovingAutoCheck As Boolean = False
@@ -552,7 +552,7 @@ Public Class IxleZaGrid
         Dim Selection As List(Of Integer) = Nothing
         Try
             ShowProgress(True)
-            If KeepSelection Then Selection = SelectedIDs()
+            If KeepSelection AndAlso HoldSelection Then Selection = SelectedIDs()
             iQryLevel1 = SQL1
             iQryLevel2 = SQL2
             iParentColumn = ParentColumn
@@ -606,9 +606,10 @@ Public Class IxleZaGrid
 
     Private Sub LoadQuery(ByVal SQL As String, ByVal CountSQL As String, ByVal KeepSelection As Boolean, ByVal KeyColumn As String, Optional ByVal SamePageQuery As Boolean = False)
         Dim Selection As List(Of Integer) = Nothing
+        If IsSuspended Then Exit Sub
         Try
             ShowProgress(True)
-            If KeepSelection Then Selection = SelectedIDs(KeyColumn)
+            If KeepSelection AndAlso HoldSelection Then Selection = SelectedIDs(KeyColumn)
             If Not SamePageQuery AndAlso SQL <> iLastQuery Then Pager.CurrentPageIndex = 1
             iLastQuery = SQL
             iLastCountQuery = CountSQL
@@ -909,19 +910,7 @@ Public Class IxleZaGrid
                 If FirstSelectedRow() IsNot Nothing Then RaiseEvent OnEdit()
             Case Keys.Delete
                 If FirstSelectedRow() IsNot Nothing Then RaiseEvent OnDelete()
-            Case Keys.C
-                If e.Control AndAlso AutoClipboard Then CopyToClipboard()
         End Select
-    End Sub
-
-    ''' <summary>Zkopíruje hodnotu DefaultClipboardColumn (nebo aktivní buňky) vybraných řádků.</summary>
-    Private Sub CopyToClipboard()
-        Dim Lines As New List(Of String)
-        For Each Row As UltraGridRow In Me.Selected.Rows
-            If DefaultClipboardColumn <> "" Then Lines.Add(CellValue(Row, DefaultClipboardColumn) & "")
-        Next
-        If Lines.Count = 0 AndAlso Me.ActiveCell IsNot Nothing Then Lines.Add(Me.ActiveCell.Value & "")
-        If Lines.Count > 0 Then Clipboard.SetText(String.Join(vbCrLf, Lines))
     End Sub
 
     Private Sub Me_InitializeRow(ByVal sender As Object, ByVal e As InitializeRowEventArgs) Handles Me.InitializeRow
