@@ -17,8 +17,9 @@ Public Class CoreUIListTests
         Return f
     End Function
 
+    ''' <summary>The IDs of the rows the grid shows.</summary>
     Private Shared Function IDs(Grid As Core.IxleZaGrid) As List(Of Integer)
-        Return Grid.IDs().OrderBy(Function(i) i).ToList()
+        Return Grid.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Select(Function(r) CInt(r.Cells("ID").Value)).OrderBy(Function(i) i).ToList()
     End Function
 
     <Fact>
