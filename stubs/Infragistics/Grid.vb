@@ -1,0 +1,1459 @@
+' Stand-in for Infragistics.Win.UltraWinGrid (UltraGrid with its layout, bands, columns, rows,
+' cells and events), written from what the project's files call. UltraGrid is a DataGridView:
+' it shows its DataSource (DataTable, DataSet, DataView, lists) and raises the grid events
+' (InitializeLayout, InitializeRow, AfterRowActivate, CellChange ...) from the DataGridView's own.
+Imports System.ComponentModel
+
+Namespace Infragistics.Win.Layout
+    Public Enum GridBagLayoutAllowSpanSizing
+        [Default] = 0 : None : AllowAll
+    End Enum
+    Public Enum GridBagLayoutAllowMoving
+        [Default] = 0 : None : AllowAll : AllowWithinGroup
+    End Enum
+End Namespace
+
+Namespace Infragistics.Win.UltraWinGrid
+
+#Region "Enums"
+    Public Enum AllowColSizing
+        [Default] = 0 : None : Free : Synchronized
+    End Enum
+    <Flags> Public Enum AllowMultiCellOperation
+        None = 0 : Copy = 1 : CopyWithHeaders = 2 : Cut = 4 : Delete = 8 : Paste = 16 : Undo = 32 : Redo = 64 : Reserved = 128 : All = 255
+    End Enum
+    Public Enum RowLayoutSizing
+        [Default] = 0 : None : Horizontal : Vertical : Both
+    End Enum
+    Public Enum CellClickAction
+        [Default] = 0 : Edit : RowSelect : CellSelect : EditAndSelectText : ActivateOnly
+    End Enum
+    Public Enum ColumnAutoSizeMode
+        [Default] = 0 : None : VisibleRows : SiblingRowsOnly : AllRowsInBand
+    End Enum
+    Public Enum ShowExpansionIndicator
+        [Default] = 0 : Always : Never : CheckOnExpand : CheckOnDisplay : CheckOnDisplayWhenExpanded
+    End Enum
+    Public Enum HeaderClickAction
+        [Default] = 0 : [Select] : SortSingle : SortMulti : ExternalSortSingle : ExternalSortMulti
+    End Enum
+    Public Enum RowSizing
+        [Default] = 0 : Fixed : Free : AutoFixed : AutoFree : Sychronized
+    End Enum
+    Public Enum RowConnectorStyle
+        [Default] = 0 : None : Dotted : Dashed : Solid : Inset : Raised
+    End Enum
+    Public Enum UpdateMode
+        OnRowChangeOrLostFocus = 0 : OnRowChange : OnCellChange : OnCellChangeOrLostFocus : OnUpdate : OnRowChangeOrUpdate
+    End Enum
+    Public Enum AutoFitStyle
+        None = 0 : ResizeAllColumns : ExtendLastColumn
+    End Enum
+    Public Enum PerformAutoSizeType
+        None = 0 : VisibleRows : AllRowsInBand
+    End Enum
+    Public Enum Activation
+        AllowEdit = 0 : ActivateOnly : NoEdit : Disabled
+    End Enum
+    Public Enum Nullable
+        Automatic = 0 : Null : EmptyString : [Nothing] : Disallow
+    End Enum
+    Public Enum ButtonDisplayStyle
+        OnMouseEnter = 0 : Always : OnCellActivate : OnRowActivate
+    End Enum
+    Public Enum ColumnStyle
+        [Default] = 0 : Edit : EditButton : CheckBox : DropDown : DropDownList : DropDownValidate : Button : DropDownCalendar : [Date] : DateTime : Time : [Integer] : [Double] : Currency : URL : Image
+    End Enum
+    Public Enum SortIndicator
+        [Default] = 0 : None : Ascending : Descending : Disabled
+    End Enum
+    Public Enum UltraGridAction
+        [Default] = 0 : FirstRowInBand : LastRowInBand : NextRow : PrevRow : AboveCell : BelowCell : NextCell : PrevCell : EnterEditMode : ExitEditMode : ActivateCell : ToggleCheckbox : CommitRow : UndoCell : UndoRow : DeleteRows : FirstRowInGrid : LastRowInGrid
+    End Enum
+    Public Enum SummaryType
+        Average = 0 : Count : Formula : Maximum : Minimum : Sum : Custom
+    End Enum
+#End Region
+
+#Region "Layout"
+    ''' <summary>Settings for all bands, kept and applied to the DataGridView where it has a like member.</summary>
+    Public Class UltraGridOverride
+        Friend Grid As UltraGrid
+        Public Property ActiveCellBorderThickness As Integer
+        Public Property AllowColSizing As AllowColSizing
+        Public Property AllowMultiCellOperations As AllowMultiCellOperation
+        Public Property AllowRowFiltering As DefaultableBoolean
+        Public Property AllowRowLayoutCellSizing As RowLayoutSizing
+        Public Property AllowRowLayoutCellSpanSizing As Layout.GridBagLayoutAllowSpanSizing
+        Public Property AllowRowLayoutColMoving As Layout.GridBagLayoutAllowMoving
+        Public Property AllowRowLayoutLabelSizing As RowLayoutSizing
+        Public Property AllowRowLayoutLabelSpanSizing As Layout.GridBagLayoutAllowSpanSizing
+        Public Property BorderStyleCell As UIElementBorderStyle
+        Public Property BorderStyleHeader As UIElementBorderStyle
+        Public Property BorderStyleRow As UIElementBorderStyle
+        Public Property BorderStyleRowSelector As UIElementBorderStyle
+        Public Property BorderStyleSummaryFooter As UIElementBorderStyle
+        Public Property BorderStyleSummaryFooterCaption As UIElementBorderStyle
+        Public Property BorderStyleSummaryValue As UIElementBorderStyle
+        Public Property BorderStyleTemplateAddRow As UIElementBorderStyle
+        Public Property ButtonStyle As UIElementButtonStyle
+        Public Property CellMultiLine As DefaultableBoolean
+        Public Property CellPadding As Integer
+        Public Property CellSpacing As Integer
+        Public Property ColumnAutoSizeMode As ColumnAutoSizeMode
+        Public Property DefaultRowHeight As Integer
+        Public Property ExpansionIndicator As ShowExpansionIndicator
+        Public Property HeaderAppearance As New Appearance
+        Public Property HotTrackRowAppearance As New Appearance
+        Public Property RowAppearance As New Appearance
+        Public Property RowAlternateAppearance As New Appearance
+        Public Property CellAppearance As New Appearance
+        Public Property RowSelectorAppearance As New Appearance
+        Public Property SelectedRowAppearance As New Appearance
+        Public Property ActiveRowAppearance As New Appearance
+        Public Property SummaryFooterAppearance As New Appearance
+        Public Property SummaryFooterCaptionAppearance As New Appearance
+        Public Property SummaryValueAppearance As New Appearance
+        Public Property HeaderStyle As HeaderStyle
+        Public Property RowSelectorStyle As HeaderStyle
+        Public Property RowSelectorWidth As Integer
+        Public Property RowSizing As RowSizing
+        Public Property RowSpacingAfter As Integer
+        Public Property RowSpacingBefore As Integer
+        Private _headerClick As HeaderClickAction
+        Public Property HeaderClickAction As HeaderClickAction
+            Get
+                Return _headerClick
+            End Get
+            Set(value As HeaderClickAction)
+                _headerClick = value
+                If Grid IsNot Nothing Then Grid.ApplySortMode()
+            End Set
+        End Property
+        Private _cellClick As CellClickAction
+        Public Property CellClickAction As CellClickAction
+            Get
+                Return _cellClick
+            End Get
+            Set(value As CellClickAction)
+                _cellClick = value
+                If Grid IsNot Nothing Then Grid.SelectionMode = If(value = CellClickAction.RowSelect, DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.RowHeaderSelect)
+            End Set
+        End Property
+        Private _rowSelectors As DefaultableBoolean
+        Public Property RowSelectors As DefaultableBoolean
+            Get
+                Return _rowSelectors
+            End Get
+            Set(value As DefaultableBoolean)
+                _rowSelectors = value
+                If Grid IsNot Nothing Then Grid.RowHeadersVisible = (value <> DefaultableBoolean.False)
+            End Set
+        End Property
+        Private _allowUpdate As DefaultableBoolean
+        Public Property AllowUpdate As DefaultableBoolean
+            Get
+                Return _allowUpdate
+            End Get
+            Set(value As DefaultableBoolean)
+                _allowUpdate = value
+                If Grid IsNot Nothing Then Grid.ReadOnly = (value = DefaultableBoolean.False)
+            End Set
+        End Property
+        Private _allowDelete As DefaultableBoolean
+        Public Property AllowDelete As DefaultableBoolean
+            Get
+                Return _allowDelete
+            End Get
+            Set(value As DefaultableBoolean)
+                _allowDelete = value
+                If Grid IsNot Nothing Then Grid.AllowUserToDeleteRows = (value <> DefaultableBoolean.False)
+            End Set
+        End Property
+        Public Property NodeStyle As Integer
+    End Class
+
+    Public Class GroupByBox
+        Public Property Prompt As String = ""
+        Public Property Hidden As Boolean = True
+        Public Property Appearance As New Appearance
+        Public Property BorderStyle As UIElementBorderStyle
+    End Class
+
+    ''' <summary>Layout of the grid: its bands and the settings for all of them.</summary>
+    Public Class UltraGridLayout
+        Friend ReadOnly Grid As UltraGrid
+        Friend Sub New(grid As UltraGrid)
+            Me.Grid = grid
+            Bands = New BandsCollection(Me)
+            Override = New UltraGridOverride With {.Grid = grid}
+            UIElement = New UltraGridUIElement With {.Control = grid}
+        End Sub
+        Public ReadOnly Property Bands As BandsCollection
+        Public ReadOnly Property BandsSerializer As BandsCollection
+            Get
+                Return Bands
+            End Get
+        End Property
+        Public ReadOnly Property Override As UltraGridOverride
+        Public ReadOnly Property GroupByBox As New GroupByBox
+        Public ReadOnly Property UIElement As UltraGridUIElement
+        Public ReadOnly Property ValueLists As New ValueListsCollection
+        Public ReadOnly Property Grid2 As UltraGrid
+            Get
+                Return Grid
+            End Get
+        End Property
+        Private _app As Appearance
+        Public Property Appearance As Appearance
+            Get
+                If _app Is Nothing Then _app = New Appearance
+                Return _app
+            End Get
+            Set(value As Appearance)
+                _app = value
+                If value IsNot Nothing AndAlso value.BackColor <> Color.Empty Then Grid.BackgroundColor = value.BackColor
+            End Set
+        End Property
+        Private _fit As AutoFitStyle
+        Public Property AutoFitStyle As AutoFitStyle
+            Get
+                Return _fit
+            End Get
+            Set(value As AutoFitStyle)
+                _fit = value
+                Grid.AutoSizeColumnsMode = If(value = AutoFitStyle.ResizeAllColumns, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            End Set
+        End Property
+        Public Property BorderStyle As UIElementBorderStyle
+        Public Property FilterDropDownButtonImageActive As Image
+        Public Property InterBandSpacing As Integer
+        Public Property RowConnectorColor As Color
+        Public Property RowConnectorStyle As RowConnectorStyle
+        Public Property MaxColScrollRegions As Integer
+        Public Property MaxRowScrollRegions As Integer
+        Public Property ScrollStyle As Integer
+        Public Property ScrollBounds As Integer
+        Public Property TabNavigation As Integer
+        Public Property ViewStyle As Integer
+        Public Property ViewStyleBand As Integer
+        Public Property CaptionVisible As DefaultableBoolean
+        Public Property CaptionAppearance As New Appearance
+        Public Property EmptyRowSettings As Object
+        Public Property LoadStyle As Integer
+        Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType)
+            Grid.AutoResizeColumns(If(includeHeader, DataGridViewAutoSizeColumnsMode.AllCells, DataGridViewAutoSizeColumnsMode.DisplayedCellsExceptHeader))
+        End Sub
+        Public Sub Reset()
+        End Sub
+    End Class
+
+    Public Class BandsCollection
+        Inherits KeyedItems(Of UltraGridBand)
+        Private ReadOnly _layout As UltraGridLayout
+        Friend Sub New(layout As UltraGridLayout)
+            _layout = layout
+        End Sub
+        Protected Overrides Sub OnAdded(item As UltraGridBand)
+            item.Layout = _layout
+            item.Index = List.Count - 1
+        End Sub
+        ''' <summary>The band of the given key, made when it does not exist yet.</summary>
+        Friend Function Ensure(key As String) As UltraGridBand
+            Dim i = IndexOf(key)
+            If i >= 0 Then Return List(i)
+            If List.Count > 0 AndAlso Not List(0).Bound AndAlso List.Count = 1 Then Return List(0)
+            Dim b As New UltraGridBand(key, -1)
+            Add(b)
+            Return b
+        End Function
+    End Class
+#End Region
+
+#Region "Bands and columns"
+    Public Class UltraGridBand
+        Public Sub New(key As String, parentIndex As Integer)
+            Me.Key = key : ParentIndex = parentIndex
+            Columns = New ColumnsCollection(Me)
+        End Sub
+        Public Property Key As String
+        Public Property Index As Integer
+        Public ReadOnly Property ParentIndex As Integer
+        Friend Layout As UltraGridLayout
+        Friend Bound As Boolean
+        Public ReadOnly Property Columns As ColumnsCollection
+        Public ReadOnly Property Override As New UltraGridOverride
+        Public Property UseRowLayout As Boolean
+        Public Property Hidden As Boolean
+        Public Property HeaderVisible As Boolean
+        Public Property ColHeadersVisible As Boolean = True
+        Public Property CardView As Boolean
+        Public Property Header As New BandHeader
+        Public ReadOnly Property SortedColumns As New List(Of UltraGridColumn)
+        Public ReadOnly Property Summaries As New List(Of Object)
+        Public ReadOnly Property Layout2 As UltraGridLayout
+            Get
+                Return Layout
+            End Get
+        End Property
+        Public Sub ResetSortedColumns()
+            SortedColumns.Clear()
+            If Layout IsNot Nothing Then
+                Dim dv = Layout.Grid.BoundView
+                If dv IsNot Nothing Then dv.Sort = ""
+            End If
+        End Sub
+    End Class
+    Public Class BandHeader
+        Public Property Caption As String = ""
+        Public Property Appearance As New Appearance
+    End Class
+
+    Public Class ColumnsCollection
+        Inherits KeyedItems(Of UltraGridColumn)
+        Private ReadOnly _band As UltraGridBand
+        Friend Sub New(band As UltraGridBand)
+            _band = band
+        End Sub
+        Protected Overrides Sub OnAdded(item As UltraGridColumn)
+            item.Band = _band
+            item.Index = List.Count - 1
+            If _band.Layout IsNot Nothing AndAlso _band.Index = 0 Then _band.Layout.Grid.ShowColumn(item)
+        End Sub
+        Protected Overrides Sub OnRemoved(item As UltraGridColumn)
+            If item.Shown IsNot Nothing AndAlso item.Shown.DataGridView IsNot Nothing AndAlso item.Shown.DataPropertyName = "" Then item.Shown.DataGridView.Columns.Remove(item.Shown)
+        End Sub
+        ''' <summary>Adds an unbound column.</summary>
+        Public Overloads Function Add(key As String) As UltraGridColumn
+            Return Add(key, key)
+        End Function
+        Public Overloads Function Add(key As String, caption As String) As UltraGridColumn
+            Dim c As New UltraGridColumn(key) With {.Unbound = True}
+            c.Header.Caption = caption
+            MyBase.Add(c)
+            Return c
+        End Function
+    End Class
+
+    Public Class ColumnHeader
+        Friend Column_ As UltraGridColumn
+        Private _caption As String
+        Public Property Caption As String
+            Get
+                Return If(_caption, If(Column_ Is Nothing, "", Column_.Key))
+            End Get
+            Set(value As String)
+                _caption = value
+                If Column_ IsNot Nothing AndAlso Column_.Shown IsNot Nothing Then Column_.Shown.HeaderText = value
+                If Column_ IsNot Nothing AndAlso Column_.Band IsNot Nothing AndAlso Column_.Band.Layout IsNot Nothing Then Column_.Band.Layout.Grid.RaisePropertyChanged(Me, "ColumnHeader.Caption")
+            End Set
+        End Property
+        Private _pos As Integer = -1
+        Public Property VisiblePosition As Integer
+            Get
+                If Column_ IsNot Nothing AndAlso Column_.Shown IsNot Nothing AndAlso Column_.Shown.DataGridView IsNot Nothing Then Return Column_.Shown.DisplayIndex
+                Return _pos
+            End Get
+            Set(value As Integer)
+                _pos = value
+                If Column_ IsNot Nothing Then Column_.ApplyPosition()
+            End Set
+        End Property
+        Friend ReadOnly Property VisiblePositionSet As Integer
+            Get
+                Return _pos
+            End Get
+        End Property
+        Public ReadOnly Property Column As UltraGridColumn
+            Get
+                Return Column_
+            End Get
+        End Property
+        Public ReadOnly Property Band As UltraGridBand
+            Get
+                Return Column_.Band
+            End Get
+        End Property
+        Public Property Appearance As New Appearance
+        Public Property ToolTipText As String
+        Public Property Fixed As Boolean
+        Public Property Enabled As Boolean = True
+    End Class
+
+    Public Class RowLayoutColumnInfo
+        Public Property OriginX As Integer
+        Public Property OriginY As Integer
+        Public Property SpanX As Integer
+        Public Property SpanY As Integer
+        Public Property PreferredCellSize As Size
+        Public Property PreferredLabelSize As Size
+        Public Property LabelPosition As Integer
+    End Class
+
+    ''' <summary>A column of a band; its settings go onto the DataGridView column that shows it.</summary>
+    Public Class UltraGridColumn
+        Public Sub New(key As String)
+            Me.Key = key
+            Header = New ColumnHeader With {.Column_ = Me}
+        End Sub
+        Public Sub New(key As String, index As Integer, ByVal b As Boolean)
+            Me.New(key)
+        End Sub
+        Public Property Key As String
+        Public Property Index As Integer
+        Public Property Band As UltraGridBand
+        Public ReadOnly Property Header As ColumnHeader
+        Public ReadOnly Property RowLayoutColumnInfo As New RowLayoutColumnInfo
+        Friend Shown As DataGridViewColumn
+        Friend Unbound As Boolean
+        Public Property DataType As Type = GetType(String)
+        Public Property Nullable As Nullable
+        Public Property ButtonDisplayStyle As ButtonDisplayStyle
+        Public Property Tag As Object
+        Public Property MaxLength As Integer
+        Public Property MaskInput As String
+        Public Property AutoSizeMode As ColumnAutoSizeMode
+        Public Property SortIndicator As SortIndicator
+        Public Property NullText As String = ""
+        Public Property CellMultiLine As DefaultableBoolean
+        Public Property CellButtonAppearance As New Appearance
+        Public Property Style As ColumnStyle
+        Public Property ValueList As Object
+        Public Property AllowRowFiltering As DefaultableBoolean
+        Public Property AllowGroupBy As DefaultableBoolean
+        Public Property CellClickAction As CellClickAction
+        Public Property TabStop As Boolean = True
+        Private ReadOnly _cellApp As New Appearance
+        Public Property CellAppearance As Appearance
+            Get
+                Return _cellApp
+            End Get
+            Set(value As Appearance)
+                If value Is Nothing Then Return
+                _cellApp.BackColor = value.BackColor : _cellApp.ForeColor = value.ForeColor
+                _cellApp.TextHAlign = value.TextHAlign : _cellApp.Image = value.Image
+                Apply()
+            End Set
+        End Property
+        Private _hidden As Boolean
+        Public Property Hidden As Boolean
+            Get
+                Return _hidden
+            End Get
+            Set(value As Boolean)
+                _hidden = value : Apply()
+            End Set
+        End Property
+        Private _width As Integer = -1
+        Public Property Width As Integer
+            Get
+                If Shown IsNot Nothing Then Return Shown.Width
+                Return If(_width < 0, 100, _width)
+            End Get
+            Set(value As Integer)
+                _width = value : Apply()
+            End Set
+        End Property
+        Private _format As String = ""
+        Public Property Format As String
+            Get
+                Return _format
+            End Get
+            Set(value As String)
+                _format = value : Apply()
+            End Set
+        End Property
+        Private _activation As Activation
+        Public Property CellActivation As Activation
+            Get
+                Return _activation
+            End Get
+            Set(value As Activation)
+                _activation = value : Apply()
+            End Set
+        End Property
+        Public ReadOnly Property IsBound As Boolean
+            Get
+                Return Not Unbound
+            End Get
+        End Property
+
+        Friend Sub Apply()
+            If Shown Is Nothing Then Return
+            Shown.Visible = Not _hidden
+            If _width >= 0 Then Shown.Width = Math.Max(2, _width)
+            Shown.DefaultCellStyle.Format = _format
+            Shown.ReadOnly = (_activation <> Activation.AllowEdit)
+            Shown.HeaderText = Header.Caption
+            _cellApp.ApplyTo(Shown.DefaultCellStyle)
+        End Sub
+        Friend Sub ApplyPosition()
+            If Shown Is Nothing OrElse Shown.DataGridView Is Nothing Then Return
+            Dim p = Header.VisiblePositionSet
+            If p >= 0 AndAlso p < Shown.DataGridView.Columns.Count Then Shown.DisplayIndex = p
+        End Sub
+        Public Sub PerformAutoResize()
+            If Shown IsNot Nothing Then Shown.DataGridView.AutoResizeColumn(Shown.Index)
+        End Sub
+        Public Sub PerformAutoResize(type As PerformAutoSizeType)
+            PerformAutoResize()
+        End Sub
+        Public Overrides Function ToString() As String
+            Return Key
+        End Function
+    End Class
+#End Region
+
+#Region "Rows and cells"
+    Public Class UltraGridCell
+        Friend ReadOnly Row_ As UltraGridRow
+        Friend ReadOnly Column_ As UltraGridColumn
+        Friend Sub New(row As UltraGridRow, column As UltraGridColumn)
+            Row_ = row : Column_ = column
+        End Sub
+        Private ReadOnly Property Shown As DataGridViewCell
+            Get
+                If Column_.Shown Is Nothing OrElse Column_.Shown.DataGridView Is Nothing Then Return Nothing
+                Return Row_.Shown.Cells(Column_.Shown.Index)
+            End Get
+        End Property
+        Public Property Value As Object
+            Get
+                Dim drv = TryCast(Row_.ListObject, DataRowView)
+                If drv IsNot Nothing AndAlso Not Column_.Unbound AndAlso drv.DataView.Table.Columns.Contains(Column_.Key) Then Return drv(Column_.Key)
+                Dim c = Shown
+                Return If(c Is Nothing, Nothing, c.Value)
+            End Get
+            Set(value As Object)
+                Dim drv = TryCast(Row_.ListObject, DataRowView)
+                If drv IsNot Nothing AndAlso Not Column_.Unbound AndAlso drv.DataView.Table.Columns.Contains(Column_.Key) Then
+                    drv(Column_.Key) = If(value, DBNull.Value)
+                    If Shown IsNot Nothing Then Shown.DataGridView.InvalidateCell(Shown)
+                Else
+                    Dim c = Shown
+                    If c IsNot Nothing Then c.Value = value
+                End If
+            End Set
+        End Property
+        Public ReadOnly Property Text As String
+            Get
+                Dim c = Shown
+                If c IsNot Nothing AndAlso c.FormattedValue IsNot Nothing Then Return c.FormattedValue.ToString
+                Dim v = Value
+                Return If(v Is Nothing OrElse IsDBNull(v), "", v.ToString)
+            End Get
+        End Property
+        Public ReadOnly Property OriginalValue As Object
+            Get
+                Dim drv = TryCast(Row_.ListObject, DataRowView)
+                If drv IsNot Nothing AndAlso drv.Row.HasVersion(DataRowVersion.Original) Then Return drv.Row(Column_.Key, DataRowVersion.Original)
+                Return Value
+            End Get
+        End Property
+        Public ReadOnly Property Row As UltraGridRow
+            Get
+                Return Row_
+            End Get
+        End Property
+        Public ReadOnly Property Column As UltraGridColumn
+            Get
+                Return Column_
+            End Get
+        End Property
+        Public ReadOnly Property Band As UltraGridBand
+            Get
+                Return Column_.Band
+            End Get
+        End Property
+        Private _app As Appearance
+        Public Property Appearance As Appearance
+            Get
+                If _app Is Nothing Then
+                    _app = New Appearance
+                    AddHandler _app.PropertyChanged, Sub() ApplyAppearance()
+                End If
+                Return _app
+            End Get
+            Set(value As Appearance)
+                _app = value : ApplyAppearance()
+            End Set
+        End Property
+        Private Sub ApplyAppearance()
+            Dim c = Shown
+            If c IsNot Nothing AndAlso _app IsNot Nothing Then _app.ApplyTo(c.Style)
+        End Sub
+        Public Property Activation As Activation
+            Get
+                Dim c = Shown
+                Return If(c IsNot Nothing AndAlso c.ReadOnly, Activation.NoEdit, Activation.AllowEdit)
+            End Get
+            Set(value As Activation)
+                Dim c = Shown
+                If c IsNot Nothing Then c.ReadOnly = (value <> Activation.AllowEdit)
+            End Set
+        End Property
+        Public Property Tag As Object
+        Public Property ToolTipText As String
+            Get
+                Dim c = Shown
+                Return If(c Is Nothing, "", c.ToolTipText)
+            End Get
+            Set(value As String)
+                Dim c = Shown
+                If c IsNot Nothing Then c.ToolTipText = value
+            End Set
+        End Property
+        Public Property Selected As Boolean
+            Get
+                Dim c = Shown
+                Return c IsNot Nothing AndAlso c.Selected
+            End Get
+            Set(value As Boolean)
+                Dim c = Shown
+                If c IsNot Nothing Then c.Selected = value
+            End Set
+        End Property
+        Public Property ValueList As Object
+        Public Property Hidden As Boolean
+        Public Function Activate() As Boolean
+            Dim c = Shown
+            If c Is Nothing OrElse Not c.Visible Then Return False
+            c.DataGridView.CurrentCell = c
+            Return True
+        End Function
+        Public Sub Refresh()
+            Dim c = Shown
+            If c IsNot Nothing Then c.DataGridView.InvalidateCell(c)
+        End Sub
+    End Class
+
+    Public Class CellsCollection
+        Implements IEnumerable(Of UltraGridCell)
+        Private ReadOnly _row As UltraGridRow
+        Private ReadOnly _cells As New Dictionary(Of UltraGridColumn, UltraGridCell)
+        Friend Sub New(row As UltraGridRow)
+            _row = row
+        End Sub
+        Default Public ReadOnly Property Item(keyOrIndexOrColumn As Object) As UltraGridCell
+            Get
+                Dim col As UltraGridColumn = TryCast(keyOrIndexOrColumn, UltraGridColumn)
+                If col Is Nothing Then col = _row.Band.Columns(keyOrIndexOrColumn)
+                Dim c As UltraGridCell = Nothing
+                If Not _cells.TryGetValue(col, c) Then
+                    c = New UltraGridCell(_row, col)
+                    _cells(col) = c
+                End If
+                Return c
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _row.Band.Columns.Count
+            End Get
+        End Property
+        Public Function Exists(key As String) As Boolean
+            Return _row.Band.Columns.Exists(key)
+        End Function
+        Public Function GetEnumerator() As IEnumerator(Of UltraGridCell) Implements IEnumerable(Of UltraGridCell).GetEnumerator
+            Return _row.Band.Columns.Select(Function(c) Me(c)).ToList.GetEnumerator
+        End Function
+        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return GetEnumerator()
+        End Function
+    End Class
+
+    ''' <summary>A row of the grid, kept for one DataGridView row.</summary>
+    Public Class UltraGridRow
+        Friend ReadOnly Grid As UltraGrid
+        Friend ReadOnly Shown As DataGridViewRow
+        Friend Sub New(grid As UltraGrid, shown As DataGridViewRow)
+            Me.Grid = grid : Me.Shown = shown
+            Cells = New CellsCollection(Me)
+        End Sub
+        Public ReadOnly Property Cells As CellsCollection
+        Public ReadOnly Property Band As UltraGridBand
+            Get
+                Return Grid.DisplayLayout.Bands(0)
+            End Get
+        End Property
+        Public ReadOnly Property Index As Integer
+            Get
+                Return Shown.Index
+            End Get
+        End Property
+        Public ReadOnly Property VisibleIndex As Integer
+            Get
+                Return Grid.Rows.VisibleRows.IndexOf(Me)
+            End Get
+        End Property
+        Public ReadOnly Property ListIndex As Integer
+            Get
+                Return Shown.Index
+            End Get
+        End Property
+        Public ReadOnly Property ListObject As Object
+            Get
+                Return Shown.DataBoundItem
+            End Get
+        End Property
+        Public ReadOnly Property IsDataRow As Boolean
+            Get
+                Return Not Shown.IsNewRow
+            End Get
+        End Property
+        Public ReadOnly Property IsGroupByRow As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+        Public ReadOnly Property IsAddRow As Boolean
+            Get
+                Return Shown.IsNewRow
+            End Get
+        End Property
+        Public ReadOnly Property IsActiveRow As Boolean
+            Get
+                Return Grid.ActiveRow Is Me
+            End Get
+        End Property
+        Public ReadOnly Property ParentRow As UltraGridRow
+            Get
+                Return Nothing
+            End Get
+        End Property
+        Public ReadOnly Property HasChild As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+        Public Property Hidden As Boolean
+            Get
+                Return Not Shown.Visible
+            End Get
+            Set(value As Boolean)
+                If value AndAlso Grid.CurrentCell IsNot Nothing AndAlso Grid.CurrentCell.OwningRow Is Shown Then Grid.CurrentCell = Nothing
+                Dim cm = TryCast(Grid.BindingContext?(Grid.DataSource, Grid.DataMember), CurrencyManager)
+                If cm IsNot Nothing Then cm.SuspendBinding()
+                Try
+                    Shown.Visible = Not value
+                Finally
+                    If cm IsNot Nothing Then cm.ResumeBinding()
+                End Try
+            End Set
+        End Property
+        Public Property Selected As Boolean
+            Get
+                Return Shown.Selected
+            End Get
+            Set(value As Boolean)
+                Shown.Selected = value
+            End Set
+        End Property
+        Public Property Expanded As Boolean
+        Public Property Tag As Object
+            Get
+                Return Shown.Tag
+            End Get
+            Set(value As Object)
+                Shown.Tag = value
+            End Set
+        End Property
+        Public Property Height As Integer
+            Get
+                Return Shown.Height
+            End Get
+            Set(value As Integer)
+                Shown.Height = value
+            End Set
+        End Property
+        Private _app As Appearance
+        Public Property Appearance As Appearance
+            Get
+                If _app Is Nothing Then
+                    _app = New Appearance
+                    AddHandler _app.PropertyChanged, Sub() _app.ApplyTo(Shown.DefaultCellStyle)
+                End If
+                Return _app
+            End Get
+            Set(value As Appearance)
+                _app = value
+                If value IsNot Nothing Then value.ApplyTo(Shown.DefaultCellStyle)
+            End Set
+        End Property
+        Public Property Activation As Activation
+            Get
+                Return If(Shown.ReadOnly, Activation.NoEdit, Activation.AllowEdit)
+            End Get
+            Set(value As Activation)
+                Shown.ReadOnly = (value <> Activation.AllowEdit)
+            End Set
+        End Property
+        Public Function Activate() As Boolean
+            If Not Shown.Visible Then Return False
+            Dim col = Grid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).FirstOrDefault
+            If col Is Nothing Then Return False
+            Grid.CurrentCell = Shown.Cells(col.Index)
+            Return True
+        End Function
+        Public Function Update() As Boolean
+            Dim drv = TryCast(ListObject, DataRowView)
+            If drv IsNot Nothing Then drv.EndEdit()
+            Return True
+        End Function
+        Public Function Delete() As Boolean
+            Return Delete(True)
+        End Function
+        Public Function Delete(displayPrompt As Boolean) As Boolean
+            Return Grid.DeleteRows({Me}, displayPrompt)
+        End Function
+        Public Sub Refresh()
+            Grid.InvalidateRow(Shown.Index)
+        End Sub
+        Public Sub Refresh(action As Object)
+            Refresh()
+        End Sub
+        Public Sub CancelUpdate()
+            Dim drv = TryCast(ListObject, DataRowView)
+            If drv IsNot Nothing Then drv.CancelEdit()
+        End Sub
+        Public Function GetCellValue(column As UltraGridColumn) As Object
+            Return Cells(column).Value
+        End Function
+        Public Function GetCellText(column As UltraGridColumn) As String
+            Return Cells(column).Text
+        End Function
+    End Class
+
+    ''' <summary>The rows of the grid in list order.</summary>
+    Public Class RowsCollection
+        Implements IEnumerable(Of UltraGridRow)
+        Private ReadOnly _grid As UltraGrid
+        Friend Sub New(grid As UltraGrid)
+            _grid = grid
+        End Sub
+        Private Function DataRows() As IEnumerable(Of UltraGridRow)
+            Return _grid.BaseRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) _grid.RowOf(r))
+        End Function
+        Default Public ReadOnly Property Item(index As Integer) As UltraGridRow
+            Get
+                Return DataRows.ElementAt(index)
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                Return DataRows.Count
+            End Get
+        End Property
+        Public ReadOnly Property VisibleRowCount As Integer
+            Get
+                Return VisibleRows.Count
+            End Get
+        End Property
+        Public ReadOnly Property VisibleRows As List(Of UltraGridRow)
+            Get
+                Return DataRows.Where(Function(r) Not r.Hidden).ToList
+            End Get
+        End Property
+        Public ReadOnly Property FilteredInRowCount As Integer
+            Get
+                Return VisibleRowCount
+            End Get
+        End Property
+        Public Function GetRowWithListIndex(index As Integer) As UltraGridRow
+            Return DataRows.FirstOrDefault(Function(r) r.ListIndex = index)
+        End Function
+        Public Function GetFilteredInNonGroupByRows() As UltraGridRow()
+            Return VisibleRows.ToArray
+        End Function
+        Public Function GetAllNonGroupByRows() As UltraGridRow()
+            Return DataRows.ToArray
+        End Function
+        Public ReadOnly Property All As Object()
+            Get
+                Return DataRows.Cast(Of Object).ToArray
+            End Get
+        End Property
+        Public Sub Refresh(action As Object)
+            _grid.Invalidate()
+        End Sub
+        Public Sub ExpandAll(recursive As Boolean)
+        End Sub
+        Public Sub CollapseAll(recursive As Boolean)
+        End Sub
+        Public Function GetEnumerator() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
+            Return DataRows.ToList.GetEnumerator
+        End Function
+        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return GetEnumerator()
+        End Function
+    End Class
+
+    Public Class SelectedRowsCollection
+        Implements IEnumerable(Of UltraGridRow)
+        Private ReadOnly _grid As UltraGrid
+        Friend Sub New(grid As UltraGrid)
+            _grid = grid
+        End Sub
+        Private Function Items() As List(Of UltraGridRow)
+            Dim l = _grid.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) r.Index).Select(Function(r) _grid.RowOf(r)).ToList
+            Return l
+        End Function
+        Default Public ReadOnly Property Item(index As Integer) As UltraGridRow
+            Get
+                Return Items()(index)
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                Return Items.Count
+            End Get
+        End Property
+        Public Sub Clear()
+            _grid.ClearSelection()
+        End Sub
+        Public Sub Add(row As UltraGridRow)
+            row.Selected = True
+        End Sub
+        Public Sub AddRange(rows As UltraGridRow())
+            For Each r In rows
+                r.Selected = True
+            Next
+        End Sub
+        Public ReadOnly Property All As Object()
+            Get
+                Return Items.Cast(Of Object).ToArray
+            End Get
+        End Property
+        Public Function GetEnumerator() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
+            Return Items.GetEnumerator
+        End Function
+        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return GetEnumerator()
+        End Function
+    End Class
+
+    Public Class SelectedCellsCollection
+        Implements IEnumerable(Of UltraGridCell)
+        Private ReadOnly _grid As UltraGrid
+        Friend Sub New(grid As UltraGrid)
+            _grid = grid
+        End Sub
+        Private Function Items() As List(Of UltraGridCell)
+            Return _grid.SelectedCells.Cast(Of DataGridViewCell).Where(Function(c) Not c.OwningRow.IsNewRow).
+                OrderBy(Function(c) c.RowIndex).ThenBy(Function(c) c.ColumnIndex).
+                Select(Function(c) _grid.RowOf(c.OwningRow).Cells(_grid.ColumnOf(c.OwningColumn))).ToList
+        End Function
+        Default Public ReadOnly Property Item(index As Integer) As UltraGridCell
+            Get
+                Return Items()(index)
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                If _grid.SelectionMode = DataGridViewSelectionMode.FullRowSelect Then Return 0
+                Return Items.Count
+            End Get
+        End Property
+        Public Function GetEnumerator() As IEnumerator(Of UltraGridCell) Implements IEnumerable(Of UltraGridCell).GetEnumerator
+            Return Items.GetEnumerator
+        End Function
+        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return GetEnumerator()
+        End Function
+    End Class
+
+    Public Class Selected
+        Friend Sub New(grid As UltraGrid)
+            Rows = New SelectedRowsCollection(grid)
+            Cells = New SelectedCellsCollection(grid)
+        End Sub
+        Public ReadOnly Property Rows As SelectedRowsCollection
+        Public ReadOnly Property Cells As SelectedCellsCollection
+        Public ReadOnly Property Columns As New List(Of ColumnHeader)
+    End Class
+#End Region
+
+#Region "UI elements"
+    Public Class UltraGridUIElement
+        Inherits UIElement
+        Public Property LastElementEntered As UIElement
+        ''' <summary>The header or row element under the point of the grid.</summary>
+        Public Overrides Function ElementFromPoint(p As Point) As UIElement
+            Dim g = TryCast(Control, UltraGrid)
+            If g Is Nothing Then Return Nothing
+            Dim hit = g.HitTest(p.X, p.Y)
+            If hit.Type = DataGridViewHitTestType.ColumnHeader Then
+                Dim h As New HeaderUIElement With {.Control = g, .Parent = Me, .Header = g.ColumnOf(g.Columns(hit.ColumnIndex)).Header}
+                Return New TextUIElement With {.Control = g, .Parent = h}
+            End If
+            If hit.Type = DataGridViewHitTestType.Cell AndAlso hit.RowIndex >= 0 Then
+                Dim r As New RowUIElement With {.Control = g, .Parent = Me, .Row = g.RowOf(g.BaseRows(hit.RowIndex))}
+                Return New TextUIElement With {.Control = g, .Parent = r}
+            End If
+            Return Nothing
+        End Function
+    End Class
+    Public Class HeaderUIElement
+        Inherits UIElement
+        Public Property Header As ColumnHeader
+    End Class
+    Public Class RowUIElement
+        Inherits UIElement
+        Public Property Row As UltraGridRow
+    End Class
+    Public Class CellUIElement
+        Inherits UIElement
+        Public Property Cell As UltraGridCell
+    End Class
+#End Region
+
+#Region "Event args"
+    Public Class InitializeLayoutEventArgs : Inherits EventArgs
+        Public Sub New(layout As UltraGridLayout)
+            Me.Layout = layout
+        End Sub
+        Public ReadOnly Property Layout As UltraGridLayout
+    End Class
+    Public Class InitializeRowEventArgs : Inherits EventArgs
+        Public Sub New(row As UltraGridRow, reInitialize As Boolean)
+            Me.Row = row : Me.ReInitialize = reInitialize
+        End Sub
+        Public ReadOnly Property Row As UltraGridRow
+        Public ReadOnly Property ReInitialize As Boolean
+    End Class
+    Public Class RowEventArgs : Inherits EventArgs
+        Public Sub New(row As UltraGridRow)
+            Me.Row = row
+        End Sub
+        Public ReadOnly Property Row As UltraGridRow
+    End Class
+    Public Class CancelableRowEventArgs : Inherits CancelEventArgs
+        Public Sub New(row As UltraGridRow)
+            Me.Row = row
+        End Sub
+        Public ReadOnly Property Row As UltraGridRow
+    End Class
+    Public Class DoubleClickRowEventArgs : Inherits EventArgs
+        Public Sub New(row As UltraGridRow)
+            Me.Row = row
+        End Sub
+        Public ReadOnly Property Row As UltraGridRow
+    End Class
+    Public Class CellEventArgs : Inherits EventArgs
+        Public Sub New(cell As UltraGridCell)
+            Me.Cell = cell
+        End Sub
+        Public ReadOnly Property Cell As UltraGridCell
+    End Class
+    Public Class DoubleClickCellEventArgs : Inherits CellEventArgs
+        Public Sub New(cell As UltraGridCell)
+            MyBase.New(cell)
+        End Sub
+    End Class
+    Public Class ClickCellEventArgs : Inherits CellEventArgs
+        Public Sub New(cell As UltraGridCell)
+            MyBase.New(cell)
+        End Sub
+    End Class
+    Public Class CancelableCellEventArgs : Inherits CancelEventArgs
+        Public Sub New(cell As UltraGridCell)
+            Me.Cell = cell
+        End Sub
+        Public ReadOnly Property Cell As UltraGridCell
+    End Class
+    Public Class BeforeCellUpdateEventArgs : Inherits CancelableCellEventArgs
+        Public Sub New(cell As UltraGridCell, newValue As Object)
+            MyBase.New(cell)
+            Me.NewValue = newValue
+        End Sub
+        Public ReadOnly Property NewValue As Object
+    End Class
+    Public Class BeforeRowsDeletedEventArgs : Inherits CancelEventArgs
+        Public Sub New(rows As UltraGridRow(), displayPromptMsg As Boolean)
+            Me.Rows = rows : Me.DisplayPromptMsg = displayPromptMsg
+        End Sub
+        Public ReadOnly Property Rows As UltraGridRow()
+        Public Property DisplayPromptMsg As Boolean
+    End Class
+    Public Class AfterSelectChangeEventArgs : Inherits EventArgs
+        Public Sub New(type As Type)
+            Me.Type = type
+        End Sub
+        Public ReadOnly Property Type As Type
+    End Class
+#End Region
+
+    ''' <summary>
+    ''' Grid on a DataGridView. Binding a DataSource (a DataSet gives its first table) builds the
+    ''' band's columns, raises InitializeLayout and then InitializeRow for every row.
+    ''' </summary>
+    Public Class UltraGrid
+        Inherits DataGridView
+
+        Public Event InitializeLayout As EventHandler(Of InitializeLayoutEventArgs)
+        Public Event InitializeRow As EventHandler(Of InitializeRowEventArgs)
+        Public Event AfterRowActivate As EventHandler
+        Public Event BeforeRowActivate As EventHandler(Of RowEventArgs)
+        Public Event AfterCellActivate As EventHandler
+        Public Event DoubleClickRow As EventHandler(Of DoubleClickRowEventArgs)
+        Public Event DoubleClickCell As EventHandler(Of DoubleClickCellEventArgs)
+        Public Event ClickCell As EventHandler(Of ClickCellEventArgs)
+        Public Event ClickCellButton As EventHandler(Of CellEventArgs)
+        Public Event CellChange As EventHandler(Of CellEventArgs)
+        Public Event BeforeCellUpdate As EventHandler(Of BeforeCellUpdateEventArgs)
+        Public Event AfterCellUpdate As EventHandler(Of CellEventArgs)
+        Public Event BeforeExitEditMode As CancelEventHandler
+        Public Event AfterExitEditMode As EventHandler
+        Public Event BeforeEnterEditMode As CancelEventHandler
+        Public Event AfterEnterEditMode As EventHandler
+        Public Event BeforeRowsDeleted As EventHandler(Of BeforeRowsDeletedEventArgs)
+        Public Event AfterRowsDeleted As EventHandler
+        Public Event AfterRowUpdate As EventHandler(Of RowEventArgs)
+        Public Event AfterSelectChange As EventHandler(Of AfterSelectChangeEventArgs)
+        Public Event AfterSortChange As EventHandler
+        Public Event PropertyChanged As PropertyChangedEventHandler
+
+        Private ReadOnly _rowMap As New Dictionary(Of DataGridViewRow, UltraGridRow)
+        Private _binding As Boolean
+        Private _lastActive As UltraGridRow
+
+        Public Sub New()
+            DisplayLayout = New UltraGridLayout(Me)
+            Rows = New RowsCollection(Me)
+            Selected = New Selected(Me)
+            AllowUserToAddRows = False
+            AllowUserToDeleteRows = False
+            AutoGenerateColumns = True
+            BackgroundColor = SystemColors.Window
+            SelectionMode = DataGridViewSelectionMode.RowHeaderSelect
+        End Sub
+
+        Public ReadOnly Property DisplayLayout As UltraGridLayout
+        Public Shadows ReadOnly Property Rows As RowsCollection
+        Public ReadOnly Property Selected As Selected
+        Friend ReadOnly Property BaseRows As DataGridViewRowCollection
+            Get
+                Return MyBase.Rows
+            End Get
+        End Property
+        Public Property UpdateMode As UpdateMode
+        Public Property UseAppStyling As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property UseFlatMode As DefaultableBoolean
+        Public Property DrawFilter As IUIElementDrawFilter
+        Public Property CreationFilter As IUIElementCreationFilter
+        Public Property SyncWithCurrencyManager As Boolean = True
+        Public Property TextRenderingMode As TextRenderingMode
+        Public Property StyleSetName As String = ""
+        Public Property StyleLibraryName As String = ""
+
+        Friend Function RowOf(r As DataGridViewRow) As UltraGridRow
+            Dim u As UltraGridRow = Nothing
+            If Not _rowMap.TryGetValue(r, u) Then
+                u = New UltraGridRow(Me, r)
+                _rowMap(r) = u
+            End If
+            Return u
+        End Function
+        Friend Function ColumnOf(c As DataGridViewColumn) As UltraGridColumn
+            Return DisplayLayout.Bands(0).Columns.FirstOrDefault(Function(x) x.Shown Is c)
+        End Function
+
+        ''' <summary>The view the grid shows, for sorting and filtering.</summary>
+        Friend ReadOnly Property BoundView As DataView
+            Get
+                Dim src = MyBase.DataSource
+                If TypeOf src Is DataTable Then Return CType(src, DataTable).DefaultView
+                If TypeOf src Is DataView Then Return CType(src, DataView)
+                If TypeOf src Is DataSet AndAlso MyBase.DataMember <> "" Then Return CType(src, DataSet).Tables(MyBase.DataMember).DefaultView
+                Return Nothing
+            End Get
+        End Property
+
+        Public Shadows Property DataSource As Object
+            Get
+                Return MyBase.DataSource
+            End Get
+            Set(value As Object)
+                SetDataBinding(value, If(TypeOf value Is DataSet AndAlso CType(value, DataSet).Tables.Count > 0 AndAlso MyBase.DataMember = "", CType(value, DataSet).Tables(0).TableName, MyBase.DataMember))
+            End Set
+        End Property
+        Public Sub SetDataBinding(dataSource As Object, dataMember As String)
+            _binding = True
+            Try
+                _rowMap.Clear()
+                MyBase.DataSource = Nothing
+                MyBase.DataMember = If(dataMember, "")
+                MyBase.DataSource = dataSource
+            Finally
+                _binding = False
+            End Try
+            Bind()
+        End Sub
+        Public Sub SetDataBinding(dataSource As Object, dataMember As String, hideNewColumns As Boolean)
+            SetDataBinding(dataSource, dataMember)
+        End Sub
+        Public Sub DataBind()
+            Bind()
+        End Sub
+
+        ''' <summary>Matches the band's columns with the shown columns and raises the layout and row events.</summary>
+        Private Sub Bind()
+            If MyBase.DataSource Is Nothing Then Return
+            _rowMap.Clear()
+            Dim band = DisplayLayout.Bands.Ensure(If(MyBase.DataMember <> "", MyBase.DataMember, "Band 0"))
+            band.Bound = True
+            For Each dc As DataGridViewColumn In Columns
+                Dim key = If(dc.DataPropertyName <> "", dc.DataPropertyName, dc.Name)
+                Dim col As UltraGridColumn
+                If band.Columns.Exists(key) Then
+                    col = band.Columns(key)
+                Else
+                    col = New UltraGridColumn(key)
+                    band.Columns.Add(col)
+                End If
+                col.Shown = dc
+                If dc.ValueType IsNot Nothing Then col.DataType = dc.ValueType
+                col.Apply()
+            Next
+            For Each col In band.Columns.ToList
+                If col.Shown IsNot Nothing AndAlso col.Shown.DataGridView Is Nothing Then
+                    If col.Unbound Then ShowColumn(col)
+                ElseIf col.Shown Is Nothing AndAlso col.Unbound Then
+                    ShowColumn(col)
+                End If
+            Next
+            For Each col In band.Columns
+                col.ApplyPosition()
+            Next
+            ApplySortMode()
+            RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(DisplayLayout))
+            For Each r In Rows
+                RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, False))
+            Next
+        End Sub
+
+        ''' <summary>Shows an unbound column added by code.</summary>
+        Friend Sub ShowColumn(col As UltraGridColumn)
+            If Not col.Unbound OrElse (col.Shown IsNot Nothing AndAlso col.Shown.DataGridView Is Me) Then Return
+            Dim dc As DataGridViewColumn
+            If col.DataType Is GetType(Boolean) OrElse col.Style = ColumnStyle.CheckBox Then
+                dc = New DataGridViewCheckBoxColumn
+            ElseIf col.Style = ColumnStyle.Button OrElse col.Style = ColumnStyle.EditButton Then
+                dc = New DataGridViewButtonColumn
+            Else
+                dc = New DataGridViewTextBoxColumn
+            End If
+            dc.Name = col.Key
+            col.Shown = dc
+            Columns.Add(dc)
+            col.Apply()
+        End Sub
+
+        Friend Sub ApplySortMode()
+            Dim mode = If(DisplayLayout.Override.HeaderClickAction = HeaderClickAction.Select, DataGridViewColumnSortMode.NotSortable, DataGridViewColumnSortMode.Automatic)
+            For Each c As DataGridViewColumn In Columns
+                c.SortMode = mode
+            Next
+        End Sub
+
+        Friend Sub RaisePropertyChanged(source As Object, propId As String)
+            RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(New PropChangeInfo(source, propId, Nothing)))
+        End Sub
+
+        Public Property ActiveRow As UltraGridRow
+            Get
+                If CurrentCell Is Nothing OrElse CurrentCell.OwningRow Is Nothing OrElse CurrentCell.RowIndex < 0 Then Return Nothing
+                Return RowOf(CurrentCell.OwningRow)
+            End Get
+            Set(value As UltraGridRow)
+                If value Is Nothing Then
+                    CurrentCell = Nothing
+                Else
+                    value.Activate()
+                End If
+            End Set
+        End Property
+        Public Property ActiveCell As UltraGridCell
+            Get
+                If CurrentCell Is Nothing OrElse CurrentCell.RowIndex < 0 Then Return Nothing
+                Dim col = ColumnOf(CurrentCell.OwningColumn)
+                If col Is Nothing Then Return Nothing
+                Return RowOf(CurrentCell.OwningRow).Cells(col)
+            End Get
+            Set(value As UltraGridCell)
+                If value Is Nothing Then CurrentCell = Nothing Else value.Activate()
+            End Set
+        End Property
+
+        Public Function PerformAction(action As UltraGridAction) As Boolean
+            Return PerformAction(action, False, False)
+        End Function
+        Public Function PerformAction(action As UltraGridAction, shift As Boolean, control As Boolean) As Boolean
+            Select Case action
+                Case UltraGridAction.EnterEditMode : Return BeginEdit(True)
+                Case UltraGridAction.ExitEditMode : Return EndEdit()
+                Case UltraGridAction.CommitRow : Return EndEdit()
+                Case UltraGridAction.AboveCell, UltraGridAction.PrevRow : Return MoveRow(-1)
+                Case UltraGridAction.BelowCell, UltraGridAction.NextRow : Return MoveRow(1)
+                Case UltraGridAction.FirstRowInBand, UltraGridAction.FirstRowInGrid
+                    Dim r = Rows.VisibleRows.FirstOrDefault
+                    Return r IsNot Nothing AndAlso r.Activate
+                Case UltraGridAction.LastRowInBand, UltraGridAction.LastRowInGrid
+                    Dim r = Rows.VisibleRows.LastOrDefault
+                    Return r IsNot Nothing AndAlso r.Activate
+                Case UltraGridAction.DeleteRows : DeleteSelectedRows() : Return True
+                Case UltraGridAction.UndoCell, UltraGridAction.UndoRow : Return CancelEdit()
+            End Select
+            Return False
+        End Function
+        Private Function MoveRow(delta As Integer) As Boolean
+            If CurrentCell Is Nothing Then Return False
+            Dim i = CurrentCell.RowIndex + delta
+            While i >= 0 AndAlso i < MyBase.Rows.Count AndAlso Not MyBase.Rows(i).Visible
+                i += delta
+            End While
+            If i < 0 OrElse i >= MyBase.Rows.Count Then Return False
+            CurrentCell = MyBase.Rows(i).Cells(CurrentCell.ColumnIndex)
+            Return True
+        End Function
+
+        Public Sub UpdateData()
+            EndEdit()
+            Dim cm = TryCast(BindingContext?(MyBase.DataSource, MyBase.DataMember), CurrencyManager)
+            If cm IsNot Nothing Then cm.EndCurrentEdit()
+        End Sub
+        Public Sub BeginUpdate()
+            SuspendLayout()
+        End Sub
+        Public Sub EndUpdate()
+            ResumeLayout()
+            Invalidate()
+        End Sub
+        Public Sub DeleteSelectedRows()
+            DeleteSelectedRows(True)
+        End Sub
+        Public Sub DeleteSelectedRows(displayPrompt As Boolean)
+            DeleteRows(Selected.Rows.ToArray, displayPrompt)
+        End Sub
+        Friend Function DeleteRows(rows As UltraGridRow(), displayPrompt As Boolean) As Boolean
+            If rows.Length = 0 Then Return False
+            Dim e As New BeforeRowsDeletedEventArgs(rows, displayPrompt)
+            RaiseEvent BeforeRowsDeleted(Me, e)
+            If e.Cancel Then Return False
+            If e.DisplayPromptMsg AndAlso MessageBox.Show(String.Format("{0} row(s) will be deleted.", rows.Length), Text, MessageBoxButtons.OKCancel) <> DialogResult.OK Then Return False
+            For Each r In rows
+                Dim drv = TryCast(r.ListObject, DataRowView)
+                If drv IsNot Nothing Then drv.Delete() Else MyBase.Rows.Remove(r.Shown)
+                _rowMap.Remove(r.Shown)
+            Next
+            RaiseEvent AfterRowsDeleted(Me, EventArgs.Empty)
+            Return True
+        End Function
+
+#Region "Events from the DataGridView"
+        Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
+            MyBase.OnDataBindingComplete(e)
+            If _binding Then Return
+            If e.ListChangedType = ComponentModel.ListChangedType.Reset Then
+                _rowMap.Clear()
+            ElseIf e.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then
+                For Each r As DataGridViewRow In MyBase.Rows
+                    If Not r.IsNewRow AndAlso Not _rowMap.ContainsKey(r) Then RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(RowOf(r), False))
+                Next
+            End If
+        End Sub
+        Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)
+            MyBase.OnCurrentCellChanged(e)
+            Dim r = ActiveRow
+            If r IsNot _lastActive Then
+                _lastActive = r
+                If r IsNot Nothing Then RaiseEvent AfterRowActivate(Me, EventArgs.Empty)
+            End If
+            If CurrentCell IsNot Nothing Then RaiseEvent AfterCellActivate(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub OnSelectionChanged(e As EventArgs)
+            MyBase.OnSelectionChanged(e)
+            RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs(GetType(UltraGridRow)))
+        End Sub
+        Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellDoubleClick(e)
+            If e.RowIndex < 0 Then Return
+            Dim r = RowOf(MyBase.Rows(e.RowIndex))
+            RaiseEvent DoubleClickRow(Me, New DoubleClickRowEventArgs(r))
+            If e.ColumnIndex >= 0 Then
+                Dim col = ColumnOf(Columns(e.ColumnIndex))
+                If col IsNot Nothing Then RaiseEvent DoubleClickCell(Me, New DoubleClickCellEventArgs(r.Cells(col)))
+            End If
+        End Sub
+        Protected Overrides Sub OnCellClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellClick(e)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim col = ColumnOf(Columns(e.ColumnIndex))
+            If col Is Nothing Then Return
+            Dim cell = RowOf(MyBase.Rows(e.RowIndex)).Cells(col)
+            RaiseEvent ClickCell(Me, New ClickCellEventArgs(cell))
+            If TypeOf Columns(e.ColumnIndex) Is DataGridViewButtonColumn Then RaiseEvent ClickCellButton(Me, New CellEventArgs(cell))
+        End Sub
+        Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
+            Dim c As New CancelEventArgs
+            RaiseEvent BeforeEnterEditMode(Me, c)
+            e.Cancel = c.Cancel
+            MyBase.OnCellBeginEdit(e)
+            If Not e.Cancel Then RaiseEvent AfterEnterEditMode(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub OnCellEndEdit(e As DataGridViewCellEventArgs)
+            MyBase.OnCellEndEdit(e)
+            RaiseEvent AfterExitEditMode(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub OnCurrentCellDirtyStateChanged(e As EventArgs)
+            MyBase.OnCurrentCellDirtyStateChanged(e)
+            If IsCurrentCellDirty AndAlso ActiveCell IsNot Nothing Then RaiseEvent CellChange(Me, New CellEventArgs(ActiveCell))
+        End Sub
+        Protected Overrides Sub OnCellValidating(e As DataGridViewCellValidatingEventArgs)
+            MyBase.OnCellValidating(e)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not IsCurrentCellDirty Then Return
+            Dim col = ColumnOf(Columns(e.ColumnIndex))
+            If col Is Nothing Then Return
+            Dim c As New CancelEventArgs
+            RaiseEvent BeforeExitEditMode(Me, c)
+            If c.Cancel Then e.Cancel = True : Return
+            Dim b As New BeforeCellUpdateEventArgs(RowOf(MyBase.Rows(e.RowIndex)).Cells(col), e.FormattedValue)
+            RaiseEvent BeforeCellUpdate(Me, b)
+            If b.Cancel Then e.Cancel = True
+        End Sub
+        Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
+            MyBase.OnCellValueChanged(e)
+            If _binding OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim col = ColumnOf(Columns(e.ColumnIndex))
+            If col Is Nothing Then Return
+            Dim r = RowOf(MyBase.Rows(e.RowIndex))
+            RaiseEvent AfterCellUpdate(Me, New CellEventArgs(r.Cells(col)))
+            If UpdateMode = UpdateMode.OnCellChange OrElse UpdateMode = UpdateMode.OnCellChangeOrLostFocus Then r.Update()
+            RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, True))
+        End Sub
+        Protected Overrides Sub OnRowValidated(e As DataGridViewCellEventArgs)
+            MyBase.OnRowValidated(e)
+            If e.RowIndex >= 0 AndAlso e.RowIndex < MyBase.Rows.Count Then RaiseEvent AfterRowUpdate(Me, New RowEventArgs(RowOf(MyBase.Rows(e.RowIndex))))
+        End Sub
+        Protected Overrides Sub OnUserDeletingRow(e As DataGridViewRowCancelEventArgs)
+            MyBase.OnUserDeletingRow(e)
+            Dim b As New BeforeRowsDeletedEventArgs({RowOf(e.Row)}, False)
+            RaiseEvent BeforeRowsDeleted(Me, b)
+            e.Cancel = b.Cancel
+        End Sub
+        Protected Overrides Sub OnSorted(e As EventArgs)
+            MyBase.OnSorted(e)
+            RaiseEvent AfterSortChange(Me, e)
+        End Sub
+        Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
+            MyBase.OnDataError(False, e)
+        End Sub
+        Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
+            MyBase.OnMouseMove(e)
+            DisplayLayout.UIElement.LastElementEntered = DisplayLayout.UIElement.ElementFromPoint(e.Location)
+        End Sub
+#End Region
+    End Class
+
+End Namespace

@@ -1,0 +1,234 @@
+' Stand-in for Infragistics.Win.Misc (UltraLabel, UltraPanel, UltraButton, UltraGroupBox,
+' UltraSplitter, UltraDropDownButton ...), written from what the project's files call. Each is
+' the like Windows Forms control with the extra members accepted or applied.
+Imports System.ComponentModel
+
+Namespace Infragistics.Win.Misc
+
+    Public Enum CollapseUIType
+        [Default] = 0 : None : ShowButton : ShowButtonNoCollapse
+    End Enum
+    Public Enum GroupBoxViewStyle
+        [Default] = 0 : Office2000 : OfficeXP : Office2003 : VisualStudio2005 : XP : Office2007 : Rectangular
+    End Enum
+    Public Enum GroupBoxHeaderPosition
+        [Default] = 0 : TopOnBorder : TopInsideBorder : TopOutsideBorder : BottomOnBorder : LeftOnBorder : RightOnBorder
+    End Enum
+    Public Enum SplitterButtonStyle
+        [Default] = 0 : Borderless : Flat
+    End Enum
+    Public Enum Style
+        [Default] = 0 : Button : SplitButton : DropDown
+    End Enum
+    Public Enum SplitButtonStyle
+        [Default] = 0 : Button : SplitButton : DropDown
+    End Enum
+
+    Public Class UltraLabel
+        Inherits Label
+        Private ReadOnly _app As AppearanceHolder
+        Public Event PropertyChanged As PropertyChangedEventHandler
+        Public Sub New()
+            _app = New AppearanceHolder(Me)
+        End Sub
+        Public Property Appearance As Appearance
+            Get
+                Return _app.Value
+            End Get
+            Set(value As Appearance)
+                _app.Value = value
+            End Set
+        End Property
+        Public Property HotTrackAppearance As New Appearance
+        Public Property UseAppStyling As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property UseHotTracking As DefaultableBoolean
+        Public Property UseMnemonic As Boolean = True
+        Public Property DrawFilter As IUIElementDrawFilter
+        Public Property CreationFilter As IUIElementCreationFilter
+        Public Property TextRenderingMode As TextRenderingMode
+        Public Property WrapText As Boolean = True
+        Public Property ImageSize As Size = New Size(16, 16)
+        Public Property BorderStyleInner As UIElementBorderStyle
+        Public Property StyleSetName As String = ""
+        Public Property StyleLibraryName As String = ""
+        Public Property InnerBorderPadding As Size
+        Public Property UIElement As New UIElement
+        Private _border As UIElementBorderStyle
+        Public Shadows Property BorderStyle As UIElementBorderStyle
+            Get
+                Return _border
+            End Get
+            Set(value As UIElementBorderStyle)
+                _border = value
+                MyBase.BorderStyle = If(value = UIElementBorderStyle.None OrElse value = UIElementBorderStyle.Default, System.Windows.Forms.BorderStyle.None, System.Windows.Forms.BorderStyle.FixedSingle)
+            End Set
+        End Property
+        Public Property BorderStyleOuter As UIElementBorderStyle
+            Get
+                Return _border
+            End Get
+            Set(value As UIElementBorderStyle)
+                BorderStyle = value
+            End Set
+        End Property
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(New PropChangeInfo(Me, "Text", Nothing)))
+        End Sub
+    End Class
+
+    Public Class UltraPanel
+        Inherits Panel
+        Private ReadOnly _app As AppearanceHolder
+        Public Sub New()
+            _app = New AppearanceHolder(Me)
+        End Sub
+        Public Property Appearance As Appearance
+            Get
+                Return _app.Value
+            End Get
+            Set(value As Appearance)
+                _app.Value = value
+            End Set
+        End Property
+        ''' <summary>The area holding the panel's controls: the panel itself here.</summary>
+        Public ReadOnly Property ClientArea As Control
+            Get
+                Return Me
+            End Get
+        End Property
+        Public Property UseAppStyling As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property DrawFilter As IUIElementDrawFilter
+        Public Property StyleSetName As String = ""
+        Public Property HorizontalScrollbarAppearance As New Appearance
+        Public Property VerticalScrollbarAppearance As New Appearance
+        Public Property ScrollBarLook As Object
+        Private _border As UIElementBorderStyle
+        Public Shadows Property BorderStyle As UIElementBorderStyle
+            Get
+                Return _border
+            End Get
+            Set(value As UIElementBorderStyle)
+                _border = value
+                MyBase.BorderStyle = If(value = UIElementBorderStyle.None OrElse value = UIElementBorderStyle.Default, System.Windows.Forms.BorderStyle.None, System.Windows.Forms.BorderStyle.FixedSingle)
+            End Set
+        End Property
+    End Class
+
+    Public Class UltraButton
+        Inherits Button
+        Private ReadOnly _app As AppearanceHolder
+        Public Event PropertyChanged As PropertyChangedEventHandler
+        Public Sub New()
+            _app = New AppearanceHolder(Me)
+        End Sub
+        Public Property Appearance As Appearance
+            Get
+                Return _app.Value
+            End Get
+            Set(value As Appearance)
+                _app.Value = value
+            End Set
+        End Property
+        Public Property HotTrackAppearance As New Appearance
+        Public Property PressedAppearance As New Appearance
+        Public Property FocusAppearance As New Appearance
+        Public Property ButtonStyle As UIElementButtonStyle
+        Public Property UseAppStyling As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property UseHotTracking As DefaultableBoolean
+        Public Property UseFlatMode As DefaultableBoolean
+        Public Property ShowFocusRect As Boolean = True
+        Public Property ShowOutline As Boolean = True
+        Public Property WrapText As Boolean = True
+        Public Property ImageSize As Size = New Size(16, 16)
+        Public Property DrawFilter As IUIElementDrawFilter
+        Public Property TextRenderingMode As TextRenderingMode
+        Public Property StyleSetName As String = ""
+        Public Property Style As Style
+        Public Property PopupItem As Object
+        Public Property UIElement As New UIElement
+        Public Sub PerformClick2()
+            OnClick(EventArgs.Empty)
+        End Sub
+    End Class
+
+    ''' <summary>A button whose arrow opens a menu (PopupItem as ContextMenuStrip or a popup tool).</summary>
+    Public Class UltraDropDownButton
+        Inherits UltraButton
+        Public Event DroppingDown As CancelEventHandler
+        Public Event ClosedUp As EventHandler
+        Public Property ShowDropDownArrow As Boolean = True
+        Protected Overrides Sub OnClick(e As EventArgs)
+            MyBase.OnClick(e)
+            Dim menu = TryCast(PopupItem, ContextMenuStrip)
+            If menu IsNot Nothing Then
+                Dim c As New CancelEventArgs
+                RaiseEvent DroppingDown(Me, c)
+                If Not c.Cancel Then menu.Show(Me, New Point(0, Height))
+            End If
+        End Sub
+    End Class
+
+    Public Class UltraGroupBox
+        Inherits GroupBox
+        Private ReadOnly _app As AppearanceHolder
+        Public Sub New()
+            _app = New AppearanceHolder(Me)
+        End Sub
+        Public Property Appearance As Appearance
+            Get
+                Return _app.Value
+            End Get
+            Set(value As Appearance)
+                _app.Value = value
+            End Set
+        End Property
+        Public Property HeaderAppearance As New Appearance
+        Public Property ContentAreaAppearance As New Appearance
+        Public Property ViewStyle As GroupBoxViewStyle
+        Public Property HeaderPosition As GroupBoxHeaderPosition
+        Public Property HeaderBorderStyle As UIElementBorderStyle
+        Public Property BorderStyle As Integer
+        Public Property UseAppStyling As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property DrawFilter As IUIElementDrawFilter
+        Public Property Expanded As Boolean = True
+        Public Property StyleSetName As String = ""
+        Public Property ContentPadding As New Margins
+    End Class
+
+    Public Class UltraSplitter
+        Inherits Splitter
+        Public Property Appearance As New Appearance
+        Public Property ButtonAppearance As New Appearance
+        Public Property CollapsedAppearance As New Appearance
+        Public Property CollapsedButtonAppearance As New Appearance
+        Public Property HotTrackingButtonAppearance As New Appearance
+        Public Property HotTrackingAppearance As New Appearance
+        Public Property UseAppStyling As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property CollapseUIType As CollapseUIType
+        Public Property ButtonStyle As UIElementButtonStyle
+        Public Property DrawFilter As IUIElementDrawFilter
+        Public Property RestoreExtent As Integer
+        Public Property Collapsed As Boolean
+        Public Shadows Property BorderStyle As UIElementBorderStyle
+        Public Property ButtonExtent As Integer
+    End Class
+
+    Public Class UltraSplitterControlUIElement
+        Inherits UIElement
+        Public ReadOnly Property Splitter As UltraSplitter
+            Get
+                Return TryCast(Control, UltraSplitter)
+            End Get
+        End Property
+    End Class
+    Public Class SplitterButtonUIElement
+        Inherits UIElement
+    End Class
+
+End Namespace
