@@ -1,0 +1,732 @@
+' Stand-in for the smaller Infragistics namespaces the project's files call: UltraWinTabbedMdi,
+' UltraWinTree, UltraWinListView, UltraWinExplorerBar, UltraWinDock, UltraWinProgressBar,
+' UltraActivityIndicator, AppStyling and UltraWinDataSource. Each control is the like Windows
+' Forms control and shows its items.
+Imports System.ComponentModel
+
+Namespace Infragistics.Win.UltraWinTabbedMdi
+    Public Enum MdiClientBorderStyle
+        [Default] = 0 : None : Line : Inset
+    End Enum
+    Public Class MdiTabGroupSettings
+        Public Property TabStyle As UltraWinTabs.TabStyle
+        Public Property TabSizing As UltraWinTabs.TabSizing
+        Public Property ShowCloseButton As DefaultableBoolean
+        Public Property TabAreaAppearance As New Appearance
+    End Class
+    Public Class MdiTabSettings
+        Public Property TabAppearance As New Appearance
+        Public Property SelectedTabAppearance As New Appearance
+        Public Property AllowClose As DefaultableBoolean
+    End Class
+    Public Class MdiTab
+        Friend Sub New(form As Form, manager As UltraTabbedMdiManager)
+            Me.Form = form : Me.Manager = manager
+        End Sub
+        Public ReadOnly Property Form As Form
+        Friend ReadOnly Manager As UltraTabbedMdiManager
+        Public Property Text As String
+            Get
+                Return Form.Text
+            End Get
+            Set(value As String)
+                Form.Text = value
+            End Set
+        End Property
+        Public Property Key As String = ""
+        Public Property Tag As Object
+        Public ReadOnly Property Settings As New MdiTabSettings
+        Public ReadOnly Property IsFormActive As Boolean
+            Get
+                Return Form.MdiParent IsNot Nothing AndAlso Form.MdiParent.ActiveMdiChild Is Form
+            End Get
+        End Property
+        Public Sub Activate()
+            Form.Activate()
+        End Sub
+        Public Sub Close()
+            Form.Close()
+        End Sub
+    End Class
+    Public Class MdiTabEventArgs : Inherits EventArgs
+        Public Sub New(tab As MdiTab)
+            Me.Tab = tab
+        End Sub
+        Public ReadOnly Property Tab As MdiTab
+    End Class
+    Public Class CancelableMdiTabEventArgs : Inherits CancelEventArgs
+        Public Sub New(tab As MdiTab)
+            Me.Tab = tab
+        End Sub
+        Public ReadOnly Property Tab As MdiTab
+    End Class
+
+    ''' <summary>Follows the MDI children of a form as tabs and raises the tab events for them.</summary>
+    Public Class UltraTabbedMdiManager
+        Inherits Component
+        Public Event InitializeTab As EventHandler(Of MdiTabEventArgs)
+        Public Event TabSelecting As EventHandler(Of CancelableMdiTabEventArgs)
+        Public Event TabSelected As EventHandler(Of MdiTabEventArgs)
+        Public Event TabActivated As EventHandler(Of MdiTabEventArgs)
+        Public Event TabClosing As EventHandler(Of CancelableMdiTabEventArgs)
+        Public Event TabClosed As EventHandler(Of MdiTabEventArgs)
+        Private ReadOnly _tabs As New Dictionary(Of Form, MdiTab)
+        Private _parent As Form
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container?.Add(Me)
+        End Sub
+        Public Property BorderStyle As MdiClientBorderStyle
+        Public ReadOnly Property TabGroupSettings As New MdiTabGroupSettings
+        Public ReadOnly Property TabSettings As New MdiTabSettings
+        Public Property ViewStyle As Integer
+        Public Property UseAppStyling As Boolean = True
+        Public Property Enabled As Boolean = True
+        Public Property MdiParent As Form
+            Get
+                Return _parent
+            End Get
+            Set(value As Form)
+                If _parent IsNot Nothing Then RemoveHandler _parent.MdiChildActivate, AddressOf ChildActivated
+                _parent = value
+                If value IsNot Nothing Then AddHandler value.MdiChildActivate, AddressOf ChildActivated
+            End Set
+        End Property
+        Public ReadOnly Property Tabs As List(Of MdiTab)
+            Get
+                Return _tabs.Values.ToList
+            End Get
+        End Property
+        Public Function TabFromForm(form As Form) As MdiTab
+            Dim t As MdiTab = Nothing
+            If form IsNot Nothing Then _tabs.TryGetValue(form, t)
+            Return t
+        End Function
+        Public ReadOnly Property ActiveTab As MdiTab
+            Get
+                Return TabFromForm(_parent?.ActiveMdiChild)
+            End Get
+        End Property
+        Private Sub ChildActivated(sender As Object, e As EventArgs)
+            Dim f = _parent.ActiveMdiChild
+            If f Is Nothing Then Return
+            Dim t As MdiTab = Nothing
+            If Not _tabs.TryGetValue(f, t) Then
+                t = New MdiTab(f, Me)
+                _tabs(f) = t
+                AddHandler f.FormClosing, Sub(s, ce)
+                                              Dim c As New CancelableMdiTabEventArgs(t)
+                                              RaiseEvent TabClosing(Me, c)
+                                              If c.Cancel Then ce.Cancel = True
+                                          End Sub
+                AddHandler f.FormClosed, Sub()
+                                             _tabs.Remove(f)
+                                             RaiseEvent TabClosed(Me, New MdiTabEventArgs(t))
+                                         End Sub
+                RaiseEvent InitializeTab(Me, New MdiTabEventArgs(t))
+            End If
+            RaiseEvent TabSelecting(Me, New CancelableMdiTabEventArgs(t))
+            RaiseEvent TabSelected(Me, New MdiTabEventArgs(t))
+            RaiseEvent TabActivated(Me, New MdiTabEventArgs(t))
+        End Sub
+    End Class
+End Namespace
+
+Namespace Infragistics.Win.UltraWinTree
+    Public Enum NodeStyle
+        [Default] = 0 : Standard : CheckBox : CheckBoxTriState : OptionButton : Synchronized
+    End Enum
+    Public Enum UltraTreeDisplayStyle
+        [Default] = 0 : Standard : WindowsVista
+    End Enum
+    Public Class NodeOverride
+        Public Property NodeStyle As NodeStyle
+        Public Property NodeAppearance As New Appearance
+        Public Property SelectedNodeAppearance As New Appearance
+        Public Property ActiveNodeAppearance As New Appearance
+        Public Property HotTracking As DefaultableBoolean
+        Public Property ShowExpansionIndicator As Integer
+        Public Property ItemHeight As Integer
+        Public Property Sort As Integer
+    End Class
+
+    ''' <summary>A node: a TreeNode whose Name is its key.</summary>
+    Public Class UltraTreeNode
+        Inherits TreeNode
+        Public Sub New()
+            Nodes = New TreeNodesCollection(MyBase.Nodes)
+        End Sub
+        Public Sub New(key As String)
+            Me.New()
+            Name = key
+        End Sub
+        Public Sub New(key As String, text As String)
+            Me.New(key)
+            Me.Text = text
+        End Sub
+        Public Property Key As String
+            Get
+                Return Name
+            End Get
+            Set(value As String)
+                Name = value
+            End Set
+        End Property
+        Public Shadows ReadOnly Property Nodes As TreeNodesCollection
+        Public ReadOnly Property Override As New NodeOverride
+        Public ReadOnly Property LeftImages As New List(Of Object)
+        Public ReadOnly Property Cells As New Dictionary(Of String, Object)
+        Public Property DataKey As Object
+        Public Property Visible As Boolean = True
+        Public Property Enabled As Boolean = True
+        Public Property Selected As Boolean
+            Get
+                Return TreeView IsNot Nothing AndAlso TreeView.SelectedNode Is Me
+            End Get
+            Set(value As Boolean)
+                If value AndAlso TreeView IsNot Nothing Then TreeView.SelectedNode = Me
+            End Set
+        End Property
+        Public Property Expanded As Boolean
+            Get
+                Return IsExpanded
+            End Get
+            Set(value As Boolean)
+                If value Then Expand() Else Collapse()
+            End Set
+        End Property
+        Public Property CheckedState As CheckState
+            Get
+                Return If(Checked, CheckState.Checked, CheckState.Unchecked)
+            End Get
+            Set(value As CheckState)
+                Checked = (value = CheckState.Checked)
+            End Set
+        End Property
+        Public Shadows ReadOnly Property Parent As UltraTreeNode
+            Get
+                Return TryCast(MyBase.Parent, UltraTreeNode)
+            End Get
+        End Property
+        Public ReadOnly Property HasNodes As Boolean
+            Get
+                Return Nodes.Count > 0
+            End Get
+        End Property
+        Public ReadOnly Property Control As UltraTree
+            Get
+                Return TryCast(TreeView, UltraTree)
+            End Get
+        End Property
+        Public Sub BringIntoView()
+            EnsureVisible()
+        End Sub
+        Public Sub ExpandAll(Optional type As Object = Nothing)
+            MyBase.ExpandAll()
+        End Sub
+    End Class
+
+    Public Class NodeEnumerator
+        Implements IEnumerator
+        Private ReadOnly _items As List(Of UltraTreeNode)
+        Private _i As Integer = -1
+        Friend Sub New(items As IEnumerable(Of UltraTreeNode))
+            _items = items.ToList
+        End Sub
+        Public ReadOnly Property Current As UltraTreeNode
+            Get
+                Return _items(_i)
+            End Get
+        End Property
+        Private ReadOnly Property Current1 As Object Implements IEnumerator.Current
+            Get
+                Return Current
+            End Get
+        End Property
+        Public Function MoveNext() As Boolean Implements IEnumerator.MoveNext
+            _i += 1
+            Return _i < _items.Count
+        End Function
+        Public Sub Reset() Implements IEnumerator.Reset
+            _i = -1
+        End Sub
+    End Class
+
+    ''' <summary>The nodes under a tree or node, reached by position or key.</summary>
+    Public Class TreeNodesCollection
+        Implements IEnumerable
+        Private ReadOnly _base As TreeNodeCollection
+        Friend Sub New(b As TreeNodeCollection)
+            _base = b
+        End Sub
+        Default Public ReadOnly Property Item(indexOrKey As Object) As UltraTreeNode
+            Get
+                If TypeOf indexOrKey Is String Then Return CType(_base(CStr(indexOrKey)), UltraTreeNode)
+                Return CType(_base(CInt(indexOrKey)), UltraTreeNode)
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _base.Count
+            End Get
+        End Property
+        Public Function Add(node As UltraTreeNode) As UltraTreeNode
+            _base.Add(node)
+            Return node
+        End Function
+        Public Function Add(key As String, text As String) As UltraTreeNode
+            Return Add(New UltraTreeNode(key, text))
+        End Function
+        Public Function Add(text As String) As UltraTreeNode
+            Return Add(New UltraTreeNode("", text))
+        End Function
+        Public Function Add() As UltraTreeNode
+            Return Add(New UltraTreeNode)
+        End Function
+        Public Sub AddRange(nodes As UltraTreeNode())
+            _base.AddRange(nodes)
+        End Sub
+        Public Function Insert(index As Integer, key As String, text As String) As UltraTreeNode
+            Dim n As New UltraTreeNode(key, text)
+            _base.Insert(index, n)
+            Return n
+        End Function
+        Public Sub Remove(node As UltraTreeNode)
+            _base.Remove(node)
+        End Sub
+        Public Sub RemoveAt(index As Integer)
+            _base.RemoveAt(index)
+        End Sub
+        Public Sub Clear()
+            _base.Clear()
+        End Sub
+        Public Function Exists(key As String) As Boolean
+            Return _base.ContainsKey(key)
+        End Function
+        Public Function IndexOf(node As UltraTreeNode) As Integer
+            Return _base.IndexOf(node)
+        End Function
+        Public ReadOnly Property All As Object()
+            Get
+                Return _base.Cast(Of Object).ToArray
+            End Get
+        End Property
+        Public Function GetEnumerator() As NodeEnumerator
+            Return New NodeEnumerator(_base.OfType(Of UltraTreeNode))
+        End Function
+        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return GetEnumerator()
+        End Function
+    End Class
+
+    Public Class UltraTreeNodeColumn
+        Public Property Key As String = ""
+        Public Property Text As String = ""
+        Public Property Visible As Boolean = True
+        Public Property DataType As Type
+        Public Property Width As Integer
+    End Class
+    Public Class TreeColumnsCollection
+        Inherits KeyedItems(Of UltraTreeNodeColumn)
+        Public Class UltraTreeNodeColumnEnumerator
+            Implements IEnumerator
+            Private ReadOnly _items As List(Of UltraTreeNodeColumn)
+            Private _i As Integer = -1
+            Friend Sub New(items As List(Of UltraTreeNodeColumn))
+                _items = items
+            End Sub
+            Public ReadOnly Property Current As UltraTreeNodeColumn
+                Get
+                    Return _items(_i)
+                End Get
+            End Property
+            Private ReadOnly Property Current1 As Object Implements IEnumerator.Current
+                Get
+                    Return Current
+                End Get
+            End Property
+            Public Function MoveNext() As Boolean Implements IEnumerator.MoveNext
+                _i += 1
+                Return _i < _items.Count
+            End Function
+            Public Sub Reset() Implements IEnumerator.Reset
+                _i = -1
+            End Sub
+        End Class
+        Public Shadows Function GetEnumerator() As UltraTreeNodeColumnEnumerator
+            Return New UltraTreeNodeColumnEnumerator(List.ToList)
+        End Function
+    End Class
+    Public Class UltraTreeColumnSet
+        Public Property Key As String = ""
+        Public ReadOnly Property Columns As New TreeColumnsCollection
+    End Class
+    Public Class UltraTreeColumnSettings
+        Public Property RootColumnSet As New UltraTreeColumnSet
+        Public Property AutoFitColumns As Integer
+    End Class
+    Public Class UltraTreeNodeColumnHeaderUIElement
+        Inherits UIElement
+        Public Property Column As UltraTreeNodeColumn
+    End Class
+
+    Public Class UltraTree
+        Inherits TreeView
+        Public Event AfterSelect2 As EventHandler
+        Public Sub New()
+            Nodes = New TreeNodesCollection(MyBase.Nodes)
+            HideSelection = False
+        End Sub
+        Public Shadows ReadOnly Property Nodes As TreeNodesCollection
+        Public ReadOnly Property Override As New NodeOverride
+        Public ReadOnly Property ColumnSettings As New UltraTreeColumnSettings
+        Public ReadOnly Property ControlUIElement As New UIElement
+        Public Property Appearance As New Appearance
+        Public Property UseAppStyling As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property DisplayStyle As UltraTreeDisplayStyle
+        Public Property DrawFilter As IUIElementDrawFilter
+        Public Property TextRenderingMode As TextRenderingMode
+        Public Property ViewStyle As Integer
+        Public Property NodeConnectorStyle As Integer
+        Public Shadows Property BorderStyle As UIElementBorderStyle
+        Public Property ActiveNode As UltraTreeNode
+            Get
+                Return TryCast(SelectedNode, UltraTreeNode)
+            End Get
+            Set(value As UltraTreeNode)
+                SelectedNode = value
+            End Set
+        End Property
+        Public Function GetNodeByKey(key As String) As UltraTreeNode
+            Dim f = MyBase.Nodes.Find(key, True)
+            Return If(f.Length = 0, Nothing, TryCast(f(0), UltraTreeNode))
+        End Function
+        Public Function GetNodeFromPoint(p As Point) As UltraTreeNode
+            Return TryCast(GetNodeAt(p), UltraTreeNode)
+        End Function
+        Public Function GetNodeFromPoint(x As Integer, y As Integer) As UltraTreeNode
+            Return TryCast(GetNodeAt(x, y), UltraTreeNode)
+        End Function
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            If Override.NodeStyle = NodeStyle.CheckBox OrElse Override.NodeStyle = NodeStyle.CheckBoxTriState Then CheckBoxes = True
+        End Sub
+    End Class
+End Namespace
+
+Namespace Infragistics.Win.UltraWinListView
+    Public Enum UltraListViewStyle
+        Icons = 0 : Tiles : Thumbnails : List : Details
+    End Enum
+    Public Class UltraListViewColumnBase
+        Friend Shown As ColumnHeader
+        Private _text As String = ""
+        Public Property Key As String = ""
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = value
+                If Shown IsNot Nothing Then Shown.Text = value
+            End Set
+        End Property
+        Public Property Width As Integer = 100
+        Public Property Visible As Boolean = True
+        Public Property DataType As Type
+        Public Property Format As String
+    End Class
+    Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
+    End Class
+    Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
+    End Class
+    Public Class SubItemColumnsCollection
+        Inherits KeyedItems(Of UltraListViewSubItemColumn)
+        Public Overloads Function Add(key As String) As UltraListViewSubItemColumn
+            Dim c As New UltraListViewSubItemColumn With {.Key = key, .Text = key}
+            Add(c)
+            Return c
+        End Function
+    End Class
+    Public Class UltraListViewColumnHeaderUIElement
+        Inherits UIElement
+        Public Property Column As UltraListViewColumnBase
+    End Class
+
+    ''' <summary>An item: a ListViewItem whose Name is its key and whose Value is its text.</summary>
+    Public Class UltraListViewItem
+        Inherits ListViewItem
+        Public Sub New()
+        End Sub
+        Public Sub New(value As Object, subItems As Object())
+            Me.Value = value
+        End Sub
+        Public Property Key As String
+            Get
+                Return Name
+            End Get
+            Set(value As String)
+                Name = value
+            End Set
+        End Property
+        Public Property Value As Object
+            Get
+                Return Text
+            End Get
+            Set(value As Object)
+                Text = If(value Is Nothing, "", value.ToString)
+            End Set
+        End Property
+        Public Property Appearance As New Appearance
+        Public Property Visible As Boolean = True
+        Public Property IsActive As Boolean
+    End Class
+
+    Public Class ItemsCollection
+        Implements IEnumerable
+        Private ReadOnly _base As ListView.ListViewItemCollection
+        Friend Sub New(b As ListView.ListViewItemCollection)
+            _base = b
+        End Sub
+        Default Public ReadOnly Property Item(indexOrKey As Object) As UltraListViewItem
+            Get
+                If TypeOf indexOrKey Is String Then Return CType(_base(CStr(indexOrKey)), UltraListViewItem)
+                Return CType(_base(CInt(indexOrKey)), UltraListViewItem)
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _base.Count
+            End Get
+        End Property
+        Public Function Add(key As String, value As Object) As UltraListViewItem
+            Dim it As New UltraListViewItem With {.Key = key, .Value = value}
+            _base.Add(it)
+            Return it
+        End Function
+        Public Function Add(item As UltraListViewItem) As UltraListViewItem
+            _base.Add(item)
+            Return item
+        End Function
+        Public Sub AddRange(items As UltraListViewItem())
+            _base.AddRange(items)
+        End Sub
+        Public Sub Clear()
+            _base.Clear()
+        End Sub
+        Public Sub Remove(item As UltraListViewItem)
+            _base.Remove(item)
+        End Sub
+        Public Function Exists(key As String) As Boolean
+            Return _base.ContainsKey(key)
+        End Function
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return _base.Cast(Of UltraListViewItem).ToList.GetEnumerator
+        End Function
+    End Class
+    Public Class SelectedItemsCollection
+        Implements IEnumerable
+        Private ReadOnly _base As ListView.SelectedListViewItemCollection
+        Friend Sub New(b As ListView.SelectedListViewItemCollection)
+            _base = b
+        End Sub
+        Default Public ReadOnly Property Item(index As Integer) As UltraListViewItem
+            Get
+                Return CType(_base(index), UltraListViewItem)
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _base.Count
+            End Get
+        End Property
+        Public Sub Clear()
+            _base.Clear()
+        End Sub
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return _base.Cast(Of UltraListViewItem).ToList.GetEnumerator
+        End Function
+    End Class
+
+    Public Class ItemSelectionChangingEventArgs : Inherits CancelEventArgs
+    End Class
+    Public Class ItemSelectionChangedEventArgs : Inherits EventArgs
+    End Class
+    Public Class ItemActivatedEventArgs : Inherits EventArgs
+        Public Sub New(item As UltraListViewItem)
+            Me.Item = item
+        End Sub
+        Public ReadOnly Property Item As UltraListViewItem
+    End Class
+    Public Class ItemSettings
+        Public Property HotTracking As Boolean
+        Public Property Appearance As New Appearance
+        Public Property SelectedAppearance As New Appearance
+        Public Property HotTrackingAppearance As New Appearance
+        Public Property DefaultImage As Image
+    End Class
+    Public Class ViewSettingsDetails
+        Public Property FullRowSelect As Boolean
+        Public Property ColumnHeaderStyle As HeaderStyle
+        Public Property ImageSize As Size
+        Public Property AutoFitColumns As Integer
+    End Class
+
+    ''' <summary>List view on a ListView; the main column and the sub-item columns are its columns.</summary>
+    Public Class UltraListView
+        Inherits ListView
+        Implements ISupportInitialize
+        Public Event ItemSelectionChanging As EventHandler(Of ItemSelectionChangingEventArgs)
+        Public Event ItemSelectionChanged As EventHandler(Of ItemSelectionChangedEventArgs)
+        Public Event ItemDoubleClick As EventHandler(Of ItemActivatedEventArgs)
+        Public Sub New()
+            Items = New ItemsCollection(MyBase.Items)
+            SelectedItems = New SelectedItemsCollection(MyBase.SelectedItems)
+            MainColumn = New UltraListViewMainColumn With {.Key = "MainColumn", .Text = ""}
+            AddHandler SubItemColumns.CollectionChanged, Sub() ShowColumns()
+            HideSelection = False
+            View = UltraListViewStyle.Details
+        End Sub
+        Public Shadows ReadOnly Property Items As ItemsCollection
+        Public Shadows ReadOnly Property SelectedItems As SelectedItemsCollection
+        Public ReadOnly Property MainColumn As UltraListViewMainColumn
+        Public ReadOnly Property SubItemColumns As New SubItemColumnsCollection
+        Public ReadOnly Property ItemSettings As New ItemSettings
+        Public ReadOnly Property ViewSettingsDetails As New ViewSettingsDetails
+        Public ReadOnly Property ControlUIElement As New UIElement
+        Public Property Appearance As New Appearance
+        Public Property UseAppStyling As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property TextRenderingMode As TextRenderingMode
+        Public Property DrawFilter As IUIElementDrawFilter
+        Public Property MainColumnText As String
+        Public Shadows Property BorderStyle As UIElementBorderStyle
+        Private _view As UltraListViewStyle
+        Public Shadows Property View As UltraListViewStyle
+            Get
+                Return _view
+            End Get
+            Set(value As UltraListViewStyle)
+                _view = value
+                Select Case value
+                    Case UltraListViewStyle.Details : MyBase.View = System.Windows.Forms.View.Details
+                    Case UltraListViewStyle.List : MyBase.View = System.Windows.Forms.View.List
+                    Case UltraListViewStyle.Tiles : MyBase.View = System.Windows.Forms.View.Tile
+                    Case Else : MyBase.View = System.Windows.Forms.View.LargeIcon
+                End Select
+                ShowColumns()
+            End Set
+        End Property
+        Public Property ActiveItem As UltraListViewItem
+            Get
+                Return TryCast(FocusedItem, UltraListViewItem)
+            End Get
+            Set(value As UltraListViewItem)
+                FocusedItem = value
+            End Set
+        End Property
+        Private Sub ShowColumns()
+            Columns.Clear()
+            MainColumn.Shown = Columns.Add(MainColumn.Key, MainColumn.Text, Math.Max(MainColumn.Width, 200))
+            For Each c In SubItemColumns
+                c.Shown = Columns.Add(c.Key, c.Text, c.Width)
+            Next
+        End Sub
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            ShowColumns()
+        End Sub
+        Protected Overrides Sub OnItemSelectionChanged(e As ListViewItemSelectionChangedEventArgs)
+            RaiseEvent ItemSelectionChanging(Me, New ItemSelectionChangingEventArgs)
+            MyBase.OnItemSelectionChanged(e)
+            RaiseEvent ItemSelectionChanged(Me, New ItemSelectionChangedEventArgs)
+        End Sub
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            MyBase.OnDoubleClick(e)
+            If ActiveItem IsNot Nothing Then RaiseEvent ItemDoubleClick(Me, New ItemActivatedEventArgs(ActiveItem))
+        End Sub
+    End Class
+End Namespace
+
+Namespace Infragistics.Win.UltraWinProgressBar
+    Public Class UltraProgressBar
+        Inherits ProgressBar
+        Public Property Appearance As New Appearance
+        Public Property FillAppearance As New Appearance
+        Public Property UseAppStyling As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property TextVisible As Boolean
+        Public Property ShowInTaskbar As Boolean
+        Public Property Text2 As String
+        Public Shadows Property BorderStyle As UIElementBorderStyle
+    End Class
+End Namespace
+
+Namespace Infragistics.Win.UltraActivityIndicator
+    Public Enum ActivityIndicatorViewStyle
+        [Default] = 0 : Continuous : Segmented
+    End Enum
+    ''' <summary>A running bar on a marquee ProgressBar.</summary>
+    Public Class UltraActivityIndicator
+        Inherits ProgressBar
+        Public Sub New()
+            Style = ProgressBarStyle.Marquee
+            MarqueeAnimationSpeed = 0
+        End Sub
+        Public Property Appearance As New Appearance
+        Public Property MarqueeFillAppearance As New Appearance
+        Public Property UseAppStyling As Boolean = True
+        Public Property ViewStyle As ActivityIndicatorViewStyle
+        Public Property AnimationSpeed As Integer
+        Public Property MarqueeAnimationStyle As Integer
+        Public Property AnimationEnabled As Boolean
+            Get
+                Return MarqueeAnimationSpeed > 0
+            End Get
+            Set(value As Boolean)
+                MarqueeAnimationSpeed = If(value, 50, 0)
+            End Set
+        End Property
+        Public Shadows Property BorderStyle As UIElementBorderStyle
+        Public Sub Start()
+            AnimationEnabled = True
+        End Sub
+        Public Sub [Stop]()
+            AnimationEnabled = False
+        End Sub
+    End Class
+End Namespace
+
+Namespace Infragistics.Win.AppStyling.Runtime
+    Public Enum ApplyAppStyling
+        Never = 0 : [Default] : Always
+    End Enum
+    Public Class InboxControlStyleSettings
+        Public Sub New(enabled As DefaultableBoolean)
+            Me.Enabled = enabled
+        End Sub
+        Public Property Enabled As DefaultableBoolean
+    End Class
+    ''' <summary>Application styling of Windows Forms controls: the settings are kept, no style library is applied.</summary>
+    Public Class InboxControlStyler
+        Inherits Component
+        Private ReadOnly _settings As New Dictionary(Of Control, InboxControlStyleSettings)
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container?.Add(Me)
+        End Sub
+        Public Property ApplyAppStyling As ApplyAppStyling
+        Public Sub SetStyleSettings(c As Control, settings As InboxControlStyleSettings)
+            _settings(c) = settings
+        End Sub
+        Public Function GetStyleSettings(c As Control) As InboxControlStyleSettings
+            Dim s As InboxControlStyleSettings = Nothing
+            If Not _settings.TryGetValue(c, s) Then s = New InboxControlStyleSettings(DefaultableBoolean.Default)
+            Return s
+        End Function
+    End Class
+End Namespace
