@@ -306,4 +306,12 @@ Partial Public Class DockDrawFilter
         End If
     End Function
 
+    ''' <summary>
+    ''' The themed background of tab item buttons and pane captions (phase 128) and the image of
+    ''' caption text areas (phase 2048) are skipped, so the flat theme colours show alone.
+    ''' </summary>
+    Public Function DrawElement(ByVal drawPhase As DrawPhase, ByRef drawParams As UIElementDrawParams) As Boolean Implements Infragistics.Win.IUIElementDrawFilter.DrawElement
+        Return drawPhase = CType(128, DrawPhase) OrElse drawPhase = CType(2048, DrawPhase)
+    End Function
+
 End Class

@@ -51,7 +51,7 @@ Public Class IMDIFormMainPanel
     End Sub
 
 #Region "        +       Assign priority level       +       "
-    Public ReadOnly Property PriorityLevel() As Integer
+    Public ReadOnly Property PriorityLevel() As Integer Implements IDockingArea.PriorityLevel
         Get
             Return 1000
         End Get

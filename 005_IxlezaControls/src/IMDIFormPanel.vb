@@ -4,7 +4,7 @@ Public Class IMDIFormPanel : Inherits Panel : Implements IDockingArea
 
 #Region " System Rotines "
 
-    Public ReadOnly Property PriorityLevel() As Integer
+    Public ReadOnly Property PriorityLevel() As Integer Implements IDockingArea.PriorityLevel
         Get
             ' Fixed priority reported through IDockingArea; the vertical splitter reports 2.
             Return 995

@@ -15,7 +15,7 @@ Public Class IMDISplitterVertical : Inherits UltraSplitter : Implements IDocking
         Me.Invalidate()
     End Sub
 
-    Public ReadOnly Property PriorityLevel() As Integer
+    Public ReadOnly Property PriorityLevel() As Integer Implements IDockingArea.PriorityLevel
         Get
             ' Fixed priority reported through IDockingArea; the form panel reports 995.
             Return 2

@@ -16,6 +16,21 @@ Public Class IMDITabsControlerItem
 
 
     Private WithEvents iController As IMDITabsControler
+
+    ''' <summary>
+    ''' A tab for the forms of one type, starting with the given form, on the given controller.
+    ''' </summary>
+    Public Sub New(ByVal f As Form, ByVal Controler As IMDITabsControler)
+        GUID = System.Guid.NewGuid.ToString
+        Forms = New List(Of Form)
+        iController = Controler
+        StyleControlEvents = IMDIStyle.StyleControlEvents
+        SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer, True)
+        PGClosing = New Infragistics.Win.UltraWinProgressBar.UltraProgressBar With {.Visible = False, .Dock = DockStyle.Bottom, .Height = 3}
+        Controls.Add(PGClosing)
+        AddForm(f)
+        ActiveForm = f
+    End Sub
     ''' <summary>
     ''' Item State
     ''' </summary>

@@ -12,6 +12,14 @@ Public Class IMDITabsSubControlerItem
     Inherits Panel
 
     Public WithEvents Form As IForm
+
+    ''' <summary>
+    ''' A tab for one child form; a form that is no IForm throws.
+    ''' </summary>
+    Public Sub New(ByVal f As Form)
+        Form = CType(f, IForm)
+        SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer, True)
+    End Sub
     Enum ScrollVisibility
         FullVisible
         PartialVisible

@@ -1,6 +1,7 @@
 Imports System.ComponentModel
 Imports System.Drawing.Text
 Imports Infragistics.Win
+Imports Appearance = Infragistics.Win.Appearance
 Imports Infragistics.Win.UltraWinTabControl
 Imports Infragistics.Win.UltraWinTabs
 Imports System.Windows.Forms

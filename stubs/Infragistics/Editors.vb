@@ -100,6 +100,7 @@ Namespace Infragistics.Win.UltraWinEditors
             End Set
         End Property
         Public Property NullText As String = ""
+        Public Property NullTextAppearance As New Appearance
         Public Property UseAppStyling As Boolean = True
         Public Property UseOsThemes As DefaultableBoolean
         Public Property UseFlatMode As DefaultableBoolean
@@ -259,6 +260,13 @@ Namespace Infragistics.Win.UltraWinEditors
         End Property
         Public Property NullText As String = ""
         Public Property Nullable As Boolean = True
+        Public Property ButtonAppearance As New Appearance
+        Public Property SelectionStart As Integer
+        Public Property SelectionLength As Integer
+        ''' <summary>A picker has no text selection; the focus goes to it.</summary>
+        Public Sub SelectAll()
+            Focus()
+        End Sub
         Public Property DropDownButtonDisplayStyle As ButtonDisplayStyle
         Public Property SpinButtonDisplayStyle As ButtonDisplayStyle
         Public Property UseAppStyling As Boolean = True

@@ -27,6 +27,8 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Public Property ItemAppearance As New Appearance
         Public Property ItemHotTrackAppearance As New Appearance
         Public Property ActiveItemAppearance As New Appearance
+        Public Property ActiveAppearance As New Appearance
+        Public Property HotTrackAppearance As New Appearance
         Public Property ActiveHeaderAppearance As New Appearance
         Public Property ItemAreaAppearance As New Appearance
         Public Property EditAppearance As New Appearance
@@ -445,7 +447,7 @@ Namespace Infragistics.Win.UltraWinDock
         Public Property TabStyle As UltraWinTabs.TabStyle
     End Class
     Public Class NavigatorSettings
-        Public Property Enabled As DefaultableBoolean
+        Public Property Enabled As Boolean
         Public Property IsPreviewVisible As DefaultableBoolean
         Public Property NavigatorStyle As NavigatorStyle
     End Class

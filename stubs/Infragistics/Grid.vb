@@ -111,6 +111,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property RowSelectorAppearance As New Appearance
         Public Property SelectedRowAppearance As New Appearance
         Public Property ActiveRowAppearance As New Appearance
+        Public Property ActiveCellAppearance As New Appearance
         Public Property SummaryFooterAppearance As New Appearance
         Public Property SummaryFooterCaptionAppearance As New Appearance
         Public Property SummaryValueAppearance As New Appearance
@@ -284,6 +285,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property Columns As ColumnsCollection
         Public ReadOnly Property Override As New UltraGridOverride
         Public Property UseRowLayout As Boolean
+        Public Property ColHeaderLines As Integer = 1
         Public Property Hidden As Boolean
         Public Property HeaderVisible As Boolean
         Public Property ColHeadersVisible As Boolean = True
@@ -411,6 +413,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property ButtonDisplayStyle As ButtonDisplayStyle
         Public Property Tag As Object
         Public Property MaxLength As Integer
+        Public Property MinWidth As Integer
+        Public Property MaxWidth As Integer
         Public Property MaskInput As String
         Public Property AutoSizeMode As ColumnAutoSizeMode
         Public Property SortIndicator As SortIndicator

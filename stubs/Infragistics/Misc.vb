@@ -54,6 +54,15 @@ Namespace Infragistics.Win.Misc
         Public Property StyleLibraryName As String = ""
         Public Property InnerBorderPadding As Size
         Public Property UIElement As New UIElement
+        ''' <summary>Space around the text, the same on both sides of each direction.</summary>
+        Public Shadows Property Padding As Size
+            Get
+                Return New Size(MyBase.Padding.Left, MyBase.Padding.Top)
+            End Get
+            Set(value As Size)
+                MyBase.Padding = New Padding(value.Width, value.Height, value.Width, value.Height)
+            End Set
+        End Property
         Private _border As UIElementBorderStyle
         Public Shadows Property BorderStyle As UIElementBorderStyle
             Get
@@ -210,6 +219,7 @@ Namespace Infragistics.Win.Misc
         Public Property HotTrackingAppearance As New Appearance
         Public Property UseAppStyling As Boolean = True
         Public Property UseOsThemes As DefaultableBoolean
+        Public Property UseHotTracking As DefaultableBoolean
         Public Property CollapseUIType As CollapseUIType
         Public Property ButtonStyle As UIElementButtonStyle
         Public Property DrawFilter As IUIElementDrawFilter

@@ -482,6 +482,9 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property Appearance As New Appearance
         Public Property Visible As Boolean = True
         Public Property IsActive As Boolean
+        Public Sub Activate()
+            If ListView IsNot Nothing Then ListView.FocusedItem = Me
+        End Sub
     End Class
 
     Public Class ItemsCollection
@@ -544,6 +547,9 @@ Namespace Infragistics.Win.UltraWinListView
         End Property
         Public Sub Clear()
             _base.Clear()
+        End Sub
+        Public Sub Add(item As UltraListViewItem)
+            item.Selected = True
         End Sub
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return _base.Cast(Of UltraListViewItem).ToList.GetEnumerator
@@ -679,6 +685,8 @@ Namespace Infragistics.Win.UltraActivityIndicator
         Public Property Appearance As New Appearance
         Public Property MarqueeFillAppearance As New Appearance
         Public Property UseAppStyling As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property MarqueeMarkerWidth As Integer
         Public Property ViewStyle As ActivityIndicatorViewStyle
         Public Property AnimationSpeed As Integer
         Public Property MarqueeAnimationStyle As Integer

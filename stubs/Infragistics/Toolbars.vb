@@ -30,6 +30,8 @@ Namespace Infragistics.Win.UltraWinToolbars
 #Region "Tool properties"
     Public Class AppearancesHolder
         Friend Owner As SharedProps
+        Public Property PressedAppearance As New Appearance
+        Public Property HotTrackAppearance As New Appearance
         Private _app As Appearance
         Public Property Appearance As Appearance
             Get
@@ -485,6 +487,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Property ToolDisplayStyle As ToolDisplayStyle
         Public Property Appearance As New Appearance
         Public Property ToolAppearance As New Appearance
+        Public Property IconAreaAppearance As New Appearance
         Public Property HotTrackAppearance As New Appearance
         Public Property PressedAppearance As New Appearance
         Public Property DockedAppearance As New Appearance

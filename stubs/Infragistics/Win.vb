@@ -538,6 +538,7 @@ Namespace Infragistics.Win
         End Sub
         Public Property Key As String
         Public Property SortStyle As ValueListSortStyle
+        Public Property SelectedIndex As Integer = -1
         Public Property DisplayStyle As Integer
         Public Property MaxDropDownItems As Integer = 8
         Public Property Appearance As New Appearance
@@ -582,6 +583,19 @@ Namespace Infragistics.Win
         End Sub
         Public Property Parent As UIElement
         Public Property Rect As Rectangle
+        Public ReadOnly Property ClipRect As Rectangle
+            Get
+                Return Rect
+            End Get
+        End Property
+        ''' <summary>Draws the control's look of the element into the graphics.</summary>
+        Public Sub Draw(g As Graphics, rect As Rectangle, doubleBuffer As Boolean, mode As AlphaBlendMode)
+            If Control Is Nothing OrElse rect.Width <= 0 OrElse rect.Height <= 0 Then Return
+            Using bmp As New Bitmap(Control.Width, Control.Height)
+                Control.DrawToBitmap(bmp, New Rectangle(0, 0, Control.Width, Control.Height))
+                g.DrawImage(bmp, rect, rect, GraphicsUnit.Pixel)
+            End Using
+        End Sub
         Public ReadOnly Property RectInsideBorders As Rectangle
             Get
                 Return Rect
@@ -626,6 +640,17 @@ Namespace Infragistics.Win
         End Sub
     End Class
 
+    Public Enum AlphaBlendMode
+        [Default] = 0 : Disabled : Standard : Optimized
+    End Enum
+    Public Class ImageAndTextUIElement : Inherits UIElement
+        Public Class ImageAndTextDependentTextUIElement : Inherits TextUIElement
+        End Class
+    End Class
+    Public Class ImageAndTextUIElementEx : Inherits ImageAndTextUIElement
+    End Class
+    Public Class EditorWithTextDisplayTextUIElement : Inherits TextUIElement
+    End Class
     Public Class TextUIElement : Inherits UIElement
         Public Property Text As String
     End Class
@@ -654,6 +679,15 @@ Namespace Infragistics.Win
                     Graphics.FillRectangle(b, rect)
                 End Using
             End If
+        End Sub
+        Public Sub DrawBorders(style As UIElementBorderStyle, sides As Border3DSide, color As Color, color2 As Color, rect As Rectangle, clip As Rectangle)
+            If Graphics Is Nothing Then Return
+            Using p As New Pen(color)
+                If (sides And Border3DSide.Top) <> 0 Then Graphics.DrawLine(p, rect.Left, rect.Top, rect.Right - 1, rect.Top)
+                If (sides And Border3DSide.Bottom) <> 0 Then Graphics.DrawLine(p, rect.Left, rect.Bottom - 1, rect.Right - 1, rect.Bottom - 1)
+                If (sides And Border3DSide.Left) <> 0 Then Graphics.DrawLine(p, rect.Left, rect.Top, rect.Left, rect.Bottom - 1)
+                If (sides And Border3DSide.Right) <> 0 Then Graphics.DrawLine(p, rect.Right - 1, rect.Top, rect.Right - 1, rect.Bottom - 1)
+            End Using
         End Sub
         Public Sub DrawBorders(style As UIElementBorderStyle, sides As Border3DSide, color As Color, rect As Rectangle, clip As Rectangle)
             If Graphics IsNot Nothing Then
