@@ -345,9 +345,10 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return If(_caption, If(Column_ Is Nothing, "", Column_.Key))
             End Get
             Set(value As String)
+                If value = Caption AndAlso _caption IsNot Nothing Then Return
                 _caption = value
                 If Column_ IsNot Nothing AndAlso Column_.Shown IsNot Nothing Then Column_.Shown.HeaderText = value
-                If Column_ IsNot Nothing AndAlso Column_.Band IsNot Nothing AndAlso Column_.Band.Layout IsNot Nothing Then Column_.Band.Layout.Grid.RaisePropertyChanged(Me, "ColumnHeader.Caption")
+                If Column_ IsNot Nothing AndAlso Column_.Band IsNot Nothing AndAlso Column_.Band.Layout IsNot Nothing Then Column_.Band.Layout.Grid.RaisePropertyChanged(Me, "Caption")
             End Set
         End Property
         Private _pos As Integer = -1

@@ -35,15 +35,21 @@ Namespace Infragistics.Win.UltraWinToolbars
         Private _app As Appearance
         Public Property Appearance As Appearance
             Get
-                If _app Is Nothing Then Appearance = New Appearance
+                If _app Is Nothing Then
+                    _app = New Appearance
+                    AddHandler _app.PropertyChanged, AddressOf AppearanceChanged
+                End If
                 Return _app
             End Get
             Set(value As Appearance)
-                _app = value
-                If _app IsNot Nothing Then AddHandler _app.PropertyChanged, Sub() Owner?.Changed()
-                Owner?.Changed()
+                _app = If(value, New Appearance)
+                AddHandler _app.PropertyChanged, AddressOf AppearanceChanged
+                AppearanceChanged(Me, EventArgs.Empty)
             End Set
         End Property
+        Private Sub AppearanceChanged(sender As Object, e As EventArgs)
+            If Owner IsNot Nothing Then Owner.Changed()
+        End Sub
     End Class
 
     ''' <summary>Properties that every instance of a tool key shares.</summary>
