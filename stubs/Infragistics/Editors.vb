@@ -75,6 +75,19 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' <summary>Text box with the editors' common members; Value is the text.</summary>
     Public Class UltraTextEditor
         Inherits TextBox
+        ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
+        Public Property BackColorInternal As Color
+            Get
+                Return BackColor
+            End Get
+            Set(value As Color)
+                If value = Color.Empty Then Return
+                Try
+                    BackColor = value
+                Catch ex As ArgumentException
+                End Try
+            End Set
+        End Property
         Private ReadOnly _app As AppearanceHolder
         Public Event ValueChanged As EventHandler
         Public Event EditorButtonClick As EditorButtonEventHandler
@@ -185,6 +198,19 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' <summary>Date editor on a DateTimePicker; Value is Nothing while no date is set.</summary>
     Public Class UltraDateTimeEditor
         Inherits DateTimePicker
+        ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
+        Public Property BackColorInternal As Color
+            Get
+                Return BackColor
+            End Get
+            Set(value As Color)
+                If value = Color.Empty Then Return
+                Try
+                    BackColor = value
+                Catch ex As ArgumentException
+                End Try
+            End Set
+        End Property
         Private _null As Boolean
         Private _app As AppearanceHolder
         Public Shadows Event ValueChanged As EventHandler
@@ -297,6 +323,19 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' <summary>Combo box of value-list items; Value is the selected item's DataValue.</summary>
     Public Class UltraComboEditor
         Inherits ComboBox
+        ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
+        Public Property BackColorInternal As Color
+            Get
+                Return BackColor
+            End Get
+            Set(value As Color)
+                If value = Color.Empty Then Return
+                Try
+                    BackColor = value
+                Catch ex As ArgumentException
+                End Try
+            End Set
+        End Property
         Private _app As AppearanceHolder
         Private _syncing As Boolean
         Public Event ValueChanged As EventHandler
@@ -478,6 +517,19 @@ Namespace Infragistics.Win.UltraWinEditors
 
     Public Class UltraCheckEditor
         Inherits CheckBox
+        ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
+        Public Property BackColorInternal As Color
+            Get
+                Return BackColor
+            End Get
+            Set(value As Color)
+                If value = Color.Empty Then Return
+                Try
+                    BackColor = value
+                Catch ex As ArgumentException
+                End Try
+            End Set
+        End Property
         Private ReadOnly _app As AppearanceHolder
         Public Event PropertyChanged As PropertyChangedEventHandler
         Public Sub New()
@@ -520,9 +572,25 @@ Namespace Infragistics.Win.UltraWinEditors
 
     Public Class UltraPictureBox
         Inherits PictureBox
+        ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
+        Public Property BackColorInternal As Color
+            Get
+                Return BackColor
+            End Get
+            Set(value As Color)
+                If value = Color.Empty Then Return
+                Try
+                    BackColor = value
+                Catch ex As ArgumentException
+                End Try
+            End Set
+        End Property
         Public Property Appearance As New Appearance
         Public Property BorderShadowColor As Color
         Public Property UseAppStyling As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property UseFlatMode As DefaultableBoolean
+        Public Property TextRenderingMode As TextRenderingMode
         Public Property ImageTransparentColor As Color
         Public Property DrawBorderShadow As Boolean
         Public Property ScaleImage As Integer

@@ -26,6 +26,19 @@ Namespace Infragistics.Win.Misc
 
     Public Class UltraLabel
         Inherits Label
+        ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
+        Public Property BackColorInternal As Color
+            Get
+                Return BackColor
+            End Get
+            Set(value As Color)
+                If value = Color.Empty Then Return
+                Try
+                    BackColor = value
+                Catch ex As ArgumentException
+                End Try
+            End Set
+        End Property
         Private ReadOnly _app As AppearanceHolder
         Public Event PropertyChanged As PropertyChangedEventHandler
         Public Sub New()
@@ -43,6 +56,7 @@ Namespace Infragistics.Win.Misc
         Public Property UseAppStyling As Boolean = True
         Public Property UseOsThemes As DefaultableBoolean
         Public Property UseHotTracking As DefaultableBoolean
+        Public Property UseFlatMode As DefaultableBoolean
         Public Property UseMnemonic As Boolean = True
         Public Property DrawFilter As IUIElementDrawFilter
         Public Property CreationFilter As IUIElementCreationFilter
@@ -89,6 +103,19 @@ Namespace Infragistics.Win.Misc
 
     Public Class UltraPanel
         Inherits Panel
+        ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
+        Public Property BackColorInternal As Color
+            Get
+                Return BackColor
+            End Get
+            Set(value As Color)
+                If value = Color.Empty Then Return
+                Try
+                    BackColor = value
+                Catch ex As ArgumentException
+                End Try
+            End Set
+        End Property
         Private ReadOnly _app As AppearanceHolder
         Public Sub New()
             _app = New AppearanceHolder(Me)
@@ -114,6 +141,11 @@ Namespace Infragistics.Win.Misc
         Public Property HorizontalScrollbarAppearance As New Appearance
         Public Property VerticalScrollbarAppearance As New Appearance
         Public Property ScrollBarLook As Object
+        Public Event PaintClient As PaintEventHandler
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            RaiseEvent PaintClient(Me, e)
+        End Sub
         Private _border As UIElementBorderStyle
         Public Shadows Property BorderStyle As UIElementBorderStyle
             Get
@@ -128,6 +160,19 @@ Namespace Infragistics.Win.Misc
 
     Public Class UltraButton
         Inherits Button
+        ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
+        Public Property BackColorInternal As Color
+            Get
+                Return BackColor
+            End Get
+            Set(value As Color)
+                If value = Color.Empty Then Return
+                Try
+                    BackColor = value
+                Catch ex As ArgumentException
+                End Try
+            End Set
+        End Property
         Private ReadOnly _app As AppearanceHolder
         Public Event PropertyChanged As PropertyChangedEventHandler
         Public Sub New()
@@ -183,6 +228,19 @@ Namespace Infragistics.Win.Misc
 
     Public Class UltraGroupBox
         Inherits GroupBox
+        ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
+        Public Property BackColorInternal As Color
+            Get
+                Return BackColor
+            End Get
+            Set(value As Color)
+                If value = Color.Empty Then Return
+                Try
+                    BackColor = value
+                Catch ex As ArgumentException
+                End Try
+            End Set
+        End Property
         Private ReadOnly _app As AppearanceHolder
         Public Sub New()
             _app = New AppearanceHolder(Me)

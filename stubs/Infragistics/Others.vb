@@ -664,6 +664,9 @@ Namespace Infragistics.Win.UltraWinProgressBar
         Public Property FillAppearance As New Appearance
         Public Property UseAppStyling As Boolean = True
         Public Property UseOsThemes As DefaultableBoolean
+        Public Property UseFlatMode As DefaultableBoolean
+        Public Property TextRenderingMode As TextRenderingMode
+        Public Property SegmentWidth As Integer
         Public Property TextVisible As Boolean
         Public Property ShowInTaskbar As Boolean
         Public Property Text2 As String
@@ -716,6 +719,10 @@ Namespace Infragistics.Win.AppStyling.Runtime
         Public Sub New(enabled As DefaultableBoolean)
             Me.Enabled = enabled
         End Sub
+        Public Sub New(styleSetName As String, enabled As DefaultableBoolean)
+            Me.StyleSetName = styleSetName : Me.Enabled = enabled
+        End Sub
+        Public Property StyleSetName As String = ""
         Public Property Enabled As DefaultableBoolean
     End Class
     ''' <summary>Application styling of Windows Forms controls: the settings are kept, no style library is applied.</summary>
@@ -736,5 +743,28 @@ Namespace Infragistics.Win.AppStyling.Runtime
             If Not _settings.TryGetValue(c, s) Then s = New InboxControlStyleSettings(DefaultableBoolean.Default)
             Return s
         End Function
+    End Class
+End Namespace
+
+Namespace Infragistics.Win.UltraWinDataSource
+    ''' <summary>A data source of bands and columns defined in the designer; rows are kept in a DataTable.</summary>
+    Public Class UltraDataSource
+        Inherits Component
+        Implements ISupportInitialize
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container?.Add(Me)
+        End Sub
+        Public ReadOnly Property Table As New DataTable
+        Public ReadOnly Property Rows As DataRowCollection
+            Get
+                Return Table.Rows
+            End Get
+        End Property
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 End Namespace

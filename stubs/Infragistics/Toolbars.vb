@@ -786,6 +786,23 @@ Namespace Infragistics.Win.UltraWinToolbars
             menu.Show(location)
         End Sub
 
+        ''' <summary>Gives the control a context menu showing the popup menu tool of the key.</summary>
+        Public Sub SetContextMenuUltra(c As Control, key As String)
+            If c Is Nothing Then Return
+            If String.IsNullOrEmpty(key) Then c.ContextMenuStrip = Nothing : Return
+            Dim menu As New ContextMenuStrip
+            AddHandler menu.Opening, Sub(s, e)
+                                         Dim p = TryCast(If(Tools.Exists(key), Tools(key), Nothing), PopupMenuTool)
+                                         If p Is Nothing Then e.Cancel = True : Return
+                                         FillMenu(menu.Items, p.Tools)
+                                         RaiseEvent AfterToolDropdown(Me, New ToolDropdownEventArgs(p))
+                                     End Sub
+            c.ContextMenuStrip = menu
+        End Sub
+        Public Function GetContextMenuUltra(c As Control) As String
+            Return Nothing
+        End Function
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             _suspended = True
         End Sub
