@@ -259,15 +259,29 @@ Namespace Infragistics.Win.UltraWinGrid
             item.Layout = _layout
             item.Index = List.Count - 1
         End Sub
-        ''' <summary>The band of the given key, made when it does not exist yet.</summary>
-        Friend Function Ensure(key As String) As UltraGridBand
-            Dim i = IndexOf(key)
-            If i >= 0 Then Return List(i)
-            If List.Count > 0 AndAlso Not List(0).Bound AndAlso List.Count = 1 Then Return List(0)
+        ''' <summary>The root band (the first one), made when there is none yet.</summary>
+        Friend Function EnsureRoot(key As String) As UltraGridBand
+            If List.Count > 0 Then Return List(0)
             Dim b As New UltraGridBand(key, -1)
             Add(b)
             Return b
         End Function
+        ''' <summary>The band of a child relation, with the child table's columns, made when missing.</summary>
+        Friend Sub EnsureChild(rel As DataRelation, parentIndex As Integer)
+            Dim b As UltraGridBand
+            If Exists(rel.RelationName) Then
+                b = Me(rel.RelationName)
+            Else
+                b = New UltraGridBand(rel.RelationName, parentIndex)
+                Add(b)
+            End If
+            For Each dc As DataColumn In rel.ChildTable.Columns
+                If Not b.Columns.Exists(dc.ColumnName) Then b.Columns.Add(New UltraGridColumn(dc.ColumnName) With {.DataType = dc.DataType})
+            Next
+            For Each r As DataRelation In rel.ChildTable.ChildRelations
+                If r.ChildTable IsNot rel.ParentTable Then EnsureChild(r, b.Index)
+            Next
+        End Sub
     End Class
 #End Region
 
@@ -841,12 +855,14 @@ Namespace Infragistics.Win.UltraWinGrid
         End Function
         Default Public ReadOnly Property Item(index As Integer) As UltraGridRow
             Get
-                Return DataRows.ElementAt(index)
+                Dim r = _grid.BaseRows(index)
+                If r.IsNewRow Then Throw New ArgumentOutOfRangeException("index")
+                Return _grid.RowOf(r)
             End Get
         End Property
         Public ReadOnly Property Count As Integer
             Get
-                Return DataRows.Count
+                Return _grid.BaseRows.Count - If(_grid.AllowUserToAddRows AndAlso _grid.BaseRows.Count > 0, 1, 0)
             End Get
         End Property
         Public ReadOnly Property VisibleRowCount As Integer
@@ -1184,6 +1200,8 @@ Namespace Infragistics.Win.UltraWinGrid
             End Set
         End Property
         Public Sub SetDataBinding(dataSource As Object, dataMember As String)
+            ' The grid shows its rows at once, also before it is placed on a form.
+            If BindingContext Is Nothing Then BindingContext = New BindingContext
             _binding = True
             Try
                 _rowMap.Clear()
@@ -1206,8 +1224,14 @@ Namespace Infragistics.Win.UltraWinGrid
         Private Sub Bind()
             If MyBase.DataSource Is Nothing Then Return
             _rowMap.Clear()
-            Dim band = DisplayLayout.Bands.Ensure(If(MyBase.DataMember <> "", MyBase.DataMember, "Band 0"))
+            Dim band = DisplayLayout.Bands.EnsureRoot(If(MyBase.DataMember <> "", MyBase.DataMember, "Band 0"))
             band.Bound = True
+            Dim view = BoundView
+            If view IsNot Nothing Then
+                For Each rel As DataRelation In view.Table.ChildRelations
+                    DisplayLayout.Bands.EnsureChild(rel, 0)
+                Next
+            End If
             For Each dc As DataGridViewColumn In Columns
                 Dim key = If(dc.DataPropertyName <> "", dc.DataPropertyName, dc.Name)
                 Dim col As UltraGridColumn
