@@ -122,7 +122,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Property DrawFilter As IUIElementDrawFilter
         Public Property TextRenderingMode As TextRenderingMode
         Public Property AlwaysInEditMode As Boolean
-        Public Property AutoSize As Boolean
+        Public Shadows Property AutoSize As Boolean
         Public Property StyleSetName As String = ""
         Public Property Nullable As Boolean = True
         Public Property ShowOverflowIndicator As Boolean
@@ -301,7 +301,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Property ButtonStyle As UIElementButtonStyle
         Public Property DrawFilter As IUIElementDrawFilter
         Public Property TextRenderingMode As TextRenderingMode
-        Public Property AutoSize As Boolean
+        Public Shadows Property AutoSize As Boolean
         Public Property [ReadOnly] As Boolean
         Public Property SelectedText As String
         Public Property BorderStyle As UIElementBorderStyle
@@ -468,7 +468,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Property DrawFilter As IUIElementDrawFilter
         Public Property TextRenderingMode As TextRenderingMode
         Public Property DropDownButtonDisplayStyle As ButtonDisplayStyle
-        Public Property AutoSize As Boolean
+        Public Shadows Property AutoSize As Boolean
         Public Property [ReadOnly] As Boolean
         Public Property HasMRUList As Boolean
         Public Property LimitToList As Boolean
@@ -535,7 +535,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Sub New()
             _app = New AppearanceHolder(Me)
         End Sub
-        Public Property Appearance As Appearance
+        Public Shadows Property Appearance As Appearance
             Get
                 Return _app.Value
             End Get
@@ -594,7 +594,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Property ImageTransparentColor As Color
         Public Property DrawBorderShadow As Boolean
         Public Property ScaleImage As Integer
-        Public Property AutoSize As Boolean
+        Public Shadows Property AutoSize As Boolean
         Public Shadows Property BorderStyle As UIElementBorderStyle
         Public Shadows Property Image As Object
             Get

@@ -57,7 +57,6 @@ Namespace Infragistics.Win.Misc
         Public Property UseOsThemes As DefaultableBoolean
         Public Property UseHotTracking As DefaultableBoolean
         Public Property UseFlatMode As DefaultableBoolean
-        Public Property UseMnemonic As Boolean = True
         Public Property DrawFilter As IUIElementDrawFilter
         Public Property CreationFilter As IUIElementCreationFilter
         Public Property TextRenderingMode As TextRenderingMode

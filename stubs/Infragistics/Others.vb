@@ -222,7 +222,7 @@ Namespace Infragistics.Win.UltraWinTree
         Public Sub BringIntoView()
             EnsureVisible()
         End Sub
-        Public Sub ExpandAll(Optional type As Object = Nothing)
+        Public Shadows Sub ExpandAll(Optional type As Object = Nothing)
             MyBase.ExpandAll()
         End Sub
     End Class
@@ -585,7 +585,7 @@ Namespace Infragistics.Win.UltraWinListView
         Inherits ListView
         Implements ISupportInitialize
         Public Event ItemSelectionChanging As EventHandler(Of ItemSelectionChangingEventArgs)
-        Public Event ItemSelectionChanged As EventHandler(Of ItemSelectionChangedEventArgs)
+        Public Shadows Event ItemSelectionChanged As EventHandler(Of ItemSelectionChangedEventArgs)
         Public Event ItemDoubleClick As EventHandler(Of ItemActivatedEventArgs)
         Public Sub New()
             Items = New ItemsCollection(MyBase.Items)

@@ -223,7 +223,7 @@ Namespace Infragistics.Win.UltraWinTabControl
                 Return SharedControlsPage.Controls
             End Get
         End Property
-        Public Property Appearance As New Appearance
+        Public Shadows Property Appearance As New Appearance
         Public Property SelectedTabAppearance As New Appearance
         Public Property ActiveTabAppearance As New Appearance
         Public Property ClientAreaAppearance As New Appearance
