@@ -7,6 +7,8 @@ Imports System.Globalization
 Namespace Infragistics.Win
     Public Enum EditCheckStyle
         [Default] = 0 : Button : CheckBox : Custom
+        Check
+        Switch
     End Enum
     Public Enum SpinButtonDisplayStyle
         None = 0 : OnLeft : OnRight

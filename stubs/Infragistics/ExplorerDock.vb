@@ -6,18 +6,44 @@ Imports System.ComponentModel
 Namespace Infragistics.Win.UltraWinExplorerBar
     Public Enum UltraExplorerBarViewStyle
         [Default] = 0 : Office2000 : Office2003 : XP : XPExplorerBar : VisualStudio2005 : Office2007
+        Office2007ReservedSpace
+        Office2010
+        Standard
+        VisualStudio
+        Wide
     End Enum
     Public Enum UltraExplorerBarStyle
         [Default] = 0 : ExplorerBar : Listbar : OutlookNavigationPane : Toolbox : VisualStudio2005Toolbox
+        OutlookCalendar
     End Enum
     Public Enum ItemStyle
         [Default] = 0 : Button : CheckBox : OptionButton : Label : StateButton
+        Application
+        Header
+        OutlookNavigationPaneButton
+        RegularCompact
+        Separator
+        SeparatorWithText
+        [Text]
+        Title
+        WithSubItems
     End Enum
     Public Enum ItemHotTrackStyle
         [Default] = 0 : None : Glow : HighlightEntireItem : HighlightImage : HighlightText
+        ForeColorHotTrack
+        HighlightBorderAndShadeImageArea
+        HotColor
+        Office2010
+        TacticalOffice2010
+        ThemedHotTrack
+        UnderlineOnHot
     End Enum
     Public Enum GroupStyle
         [Default] = 0 : LargeImages : SmallImages : ControlContainer : LargeImagesWithText
+        ListView
+        Office2010
+        SidebarList
+        UltraOutlookList
     End Enum
 
     Public Class AppearancesSet
@@ -400,18 +426,23 @@ Namespace Infragistics.Win.UltraWinDock
     End Interface
     Public Enum NavigatorStyle
         [Default] = 0 : VisualStudio2005 : VisualStudio2008 : VisualStudio2010 : Office2013
+        ExcelXpWithPreview
     End Enum
     Public Enum DragWindowStyle
         [Default] = 0 : Outline : OutlineWithIndicators : LayeredWindow : LayeredWindowWithIndicators
+        WindowRegionOnly
     End Enum
     Public Enum DragIndicatorStyle
         [Default] = 0 : VisualStudio2005 : VisualStudio2008 : VisualStudio2010 : VisualStudio2012
+        OutlineDockedWindow
     End Enum
     Public Enum WindowStyle
         [Default] = 0 : Office2003 : VisualStudio2005 : VisualStudio2008 : Office2007 : VisualStudio2010 : VisualStudio2012
+        SlideButtons
     End Enum
     Public Enum CaptionStyle
         [Default] = 0 : Standard : VisualStudio2003 : VisualStudio2005 : Office2007 : VisualStudio2010
+        VS2005
     End Enum
     Public Enum Location
         [Default] = 0 : Top : Bottom : Left : Right

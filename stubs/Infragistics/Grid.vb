@@ -7,9 +7,24 @@ Imports System.ComponentModel
 Namespace Infragistics.Win.Layout
     Public Enum GridBagLayoutAllowSpanSizing
         [Default] = 0 : None : AllowAll
+        Both
+        Cell
+        Free
+        Horizontal
+        WithEntireContainer
     End Enum
     Public Enum GridBagLayoutAllowMoving
         [Default] = 0 : None : AllowAll : AllowWithinGroup
+        AllowMove
+        AllowMoveCells
+        AllowMoveWithinGroup
+        AllowMoving
+        AllowSpanChange
+        BetweenGroups
+        Both
+        Free
+        Horizontal
+        WithinGroup
     End Enum
 End Namespace
 
@@ -21,30 +36,38 @@ Namespace Infragistics.Win.UltraWinGrid
     End Enum
     <Flags> Public Enum AllowMultiCellOperation
         None = 0 : Copy = 1 : CopyWithHeaders = 2 : Cut = 4 : Delete = 8 : Paste = 16 : Undo = 32 : Redo = 64 : Reserved = 128 : All = 255
+        [Default]
     End Enum
     Public Enum RowLayoutSizing
         [Default] = 0 : None : Horizontal : Vertical : Both
+        Free
+        RowLayoutContainer
+        VerticallyAndHorizontally
     End Enum
     Public Enum CellClickAction
         [Default] = 0 : Edit : RowSelect : CellSelect : EditAndSelectText : ActivateOnly
     End Enum
     Public Enum ColumnAutoSizeMode
         [Default] = 0 : None : VisibleRows : SiblingRowsOnly : AllRowsInBand
+        SmartAll
     End Enum
     Public Enum ShowExpansionIndicator
         [Default] = 0 : Always : Never : CheckOnExpand : CheckOnDisplay : CheckOnDisplayWhenExpanded
     End Enum
     Public Enum HeaderClickAction
         [Default] = 0 : [Select] : SortSingle : SortMulti : ExternalSortSingle : ExternalSortMulti
+        SortMultiSelectExtended
     End Enum
     Public Enum RowSizing
         [Default] = 0 : Fixed : Free : AutoFixed : AutoFree : Sychronized
+        Synchronized
     End Enum
     Public Enum RowConnectorStyle
         [Default] = 0 : None : Dotted : Dashed : Solid : Inset : Raised
     End Enum
     Public Enum UpdateMode
         OnRowChangeOrLostFocus = 0 : OnRowChange : OnCellChange : OnCellChangeOrLostFocus : OnUpdate : OnRowChangeOrUpdate
+        OnCallerRequest
     End Enum
     Public Enum AutoFitStyle
         None = 0 : ResizeAllColumns : ExtendLastColumn
@@ -60,15 +83,24 @@ Namespace Infragistics.Win.UltraWinGrid
     End Enum
     Public Enum ButtonDisplayStyle
         OnMouseEnter = 0 : Always : OnCellActivate : OnRowActivate
+        Never
     End Enum
     Public Enum ColumnStyle
         [Default] = 0 : Edit : EditButton : CheckBox : DropDown : DropDownList : DropDownValidate : Button : DropDownCalendar : [Date] : DateTime : Time : [Integer] : [Double] : Currency : URL : Image
+        CurrencyNonNegative
+        TextBox
     End Enum
     Public Enum SortIndicator
         [Default] = 0 : None : Ascending : Descending : Disabled
     End Enum
     Public Enum UltraGridAction
         [Default] = 0 : FirstRowInBand : LastRowInBand : NextRow : PrevRow : AboveCell : BelowCell : NextCell : PrevCell : EnterEditMode : ExitEditMode : ActivateCell : ToggleCheckbox : CommitRow : UndoCell : UndoRow : DeleteRows : FirstRowInGrid : LastRowInGrid
+        AboveRow
+        AutoSizeColumns
+        BelowRow
+        ExpandAll
+        ToggleCellSel
+        ToggleEditMode
     End Enum
     Public Enum SummaryType
         Average = 0 : Count : Formula : Maximum : Minimum : Sum : Custom

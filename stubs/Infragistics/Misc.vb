@@ -10,6 +10,8 @@ Namespace Infragistics.Win.Misc
     End Enum
     Public Enum GroupBoxViewStyle
         [Default] = 0 : Office2000 : OfficeXP : Office2003 : VisualStudio2005 : XP : Office2007 : Rectangular
+        WindowsVista
+        WindowsXPCommand
     End Enum
     Public Enum GroupBoxHeaderPosition
         [Default] = 0 : TopOnBorder : TopInsideBorder : TopOutsideBorder : BottomOnBorder : LeftOnBorder : RightOnBorder

@@ -7,6 +7,7 @@ Imports System.ComponentModel
 Namespace Infragistics.Win.UltraWinTabbedMdi
     Public Enum MdiClientBorderStyle
         [Default] = 0 : None : Line : Inset
+        RaisedBevel
     End Enum
     Public Class MdiTabGroupSettings
         Public Property TabStyle As UltraWinTabs.TabStyle
@@ -136,9 +137,12 @@ End Namespace
 Namespace Infragistics.Win.UltraWinTree
     Public Enum NodeStyle
         [Default] = 0 : Standard : CheckBox : CheckBoxTriState : OptionButton : Synchronized
+        ExpandText
+        OptionTree
     End Enum
     Public Enum UltraTreeDisplayStyle
         [Default] = 0 : Standard : WindowsVista
+        Office2007
     End Enum
     Public Class NodeOverride
         Public Property NodeStyle As NodeStyle
@@ -677,6 +681,11 @@ End Namespace
 Namespace Infragistics.Win.UltraActivityIndicator
     Public Enum ActivityIndicatorViewStyle
         [Default] = 0 : Continuous : Segmented
+        GradientMarquee
+        Linear
+        Marquee
+        MarqueeYBar
+        WindowsMetroII
     End Enum
     ''' <summary>A running bar on a marquee ProgressBar.</summary>
     Public Class UltraActivityIndicator
@@ -714,6 +723,14 @@ End Namespace
 Namespace Infragistics.Win.AppStyling.Runtime
     Public Enum ApplyAppStyling
         Never = 0 : [Default] : Always
+        ControlMode
+        ControlSpecific
+        Disabled
+        [False]
+        None
+        Off
+        OptIn
+        System
     End Enum
     Public Class InboxControlStyleSettings
         Public Sub New(enabled As DefaultableBoolean)

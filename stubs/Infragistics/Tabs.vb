@@ -6,12 +6,16 @@ Imports System.ComponentModel
 Namespace Infragistics.Win.UltraWinTabs
     Public Enum TabStyle
         [Default] = 0 : Flat : PropertyPage : Office2003 : Office2007Ribbon : Office2010Ribbon : VisualStudio2005 : VisualStudio2008 : Excel
+        VisualStudio
     End Enum
     Public Enum TabSizing
         [Default] = 0 : AutoSize : Fixed : Justified : Compressed : TabsPerRow : SizeToFit
+        Shrink
     End Enum
     Public Enum TabLayoutStyle
         [Default] = 0 : SingleRowAutoSize : SingleRowTabsPerRow : SingleRowFixed : SingleRowCompressed : SingleRowSizeToFit : MultiRowAutoSize : MultiRowTabsPerRow : MultiRowFixed : MultiRowSizeToFit : SingleRowJustified
+        MultiRowTabStackingLeft
+        ScrollWithSpinner
     End Enum
     Public Enum TabCloseButtonVisibility
         [Default] = 0 : Always : Never : WhenSelectedOrHotTracked : WhenSelected : WhenHotTracked
@@ -33,9 +37,55 @@ Namespace Infragistics.Win.UltraWinTabControl
 
     Public Enum ViewStyle
         [Default] = 0 : Standard : Office2003 : VisualStudio2005 : Office2007 : Office2010 : Office2013
+        Excel
+        Microsoft
+        VisualStudio
     End Enum
     Public Enum UltraTabControlStyle
         [Default] = 0 : Flat : PropertyPage : PropertyPage2003 : VisualStudio : VisualStudio2003 : Wizard : Excel : OneNote : StateButtons : Office2007Ribbon : NotePage : NotePageFlat : Office2010Ribbon : VisualStudio2012Document : Button
+        Billboard
+        BorderAdvance
+        ButtonAreaCoupled
+        ButtonSharedControls
+        Classic
+        DockedTabsAlignedRightFlat
+        ExcelTabs
+        ExcelXP
+        ExplorerBarPanel
+        FlatBorders
+        FlatThin
+        FormCaptionAreaVDotNet
+        FreeForm
+        Hot
+        HoverVibrant
+        IE8Scroll
+        NextTab
+        Office2003
+        Office2007
+        Office2010
+        Office2010Button
+        Office2010WordPad
+        OfficeXP
+        OfficeXPCloseButtonOnTab
+        OnStockExchange
+        Outlook
+        OutlookGroup
+        OutlookNavigationBar
+        OutlookNavigationPage
+        Primary
+        RoundedAutoForm
+        SelectedTabOverlapsPaneBorder
+        VS2005
+        VisualStudio2005
+        VisualStudio2005Dock
+        VisualStudio2005Toolbox
+        VisualStudio2008
+        VisualStudio2008Toolbox
+        Wide
+        WindowsVista
+        WindowsXPCommand
+        WindowsXPCommandArea
+        WorksheetFillEditors
     End Enum
     Public Enum TabOrientation
         [Default] = 0 : TopLeft : TopRight : BottomLeft : BottomRight : LeftTop : LeftBottom : RightTop : RightBottom

@@ -9,12 +9,42 @@ Namespace Infragistics.Win.UltraWinToolbars
 #Region "Enums"
     Public Enum ToolbarStyle
         [Default] = 0 : Office2000 : OfficeXP : Office2003 : VisualStudio2005 : Office2007 : Office2010 : Office2013 : WindowsVista : ScenicRibbon
+        WindowsXP
+        WindowsXPCommandBar
     End Enum
     Public Enum ToolDisplayStyle
         [Default] = 0 : ImageOnlyOnToolbars : TextOnlyAlways : TextOnlyInMenus : ImageAndText : DefaultForToolType
+        ImageAndTextOnRight
+        ImageAndTextOnRightAligned
+        ImageAndTextOnly
+        ImageOnly
+        ImageOnlyOnFlatBackground
+        ImageOnlyOnMenus
+        TextOnly
     End Enum
     Public Enum GrabHandleStyle
         [Default] = 0 : None : Hidden : Office2000 : OfficeXP : Office2003 : VisualStudio2005 : Office2007
+        Always
+        Caption
+        [Double]
+        Edge
+        Edges
+        Etched
+        Fixed
+        Flat
+        Flip
+        MultiBar
+        Near
+        NoGlyph
+        NoGrabHandles
+        NotPresent
+        RaisedWithAlwaysVisibleHandle
+        RoundedRaised
+        [Single]
+        Solid
+        Standard
+        VerticalRows
+        WhenToolbarIsFloating
     End Enum
     Public Enum DockedPosition
         Top = 0 : Bottom : Left : Right : Floating
@@ -24,6 +54,7 @@ Namespace Infragistics.Win.UltraWinToolbars
     End Enum
     Public Enum StateButtonMenuDisplayStyle
         [Default] = 0 : DisplayCheckmark : DisplayToolImage
+        Inherit
     End Enum
 #End Region
 

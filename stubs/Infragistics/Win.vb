@@ -14,15 +14,174 @@ Namespace Infragistics.Win
     End Enum
     Public Enum GradientStyle
         [Default] = 0 : None : Vertical : Horizontal : BackwardDiagonal : ForwardDiagonal : Elliptical : Rectangular : Circular : VerticalBump : HorizontalBump : GlassTop20 : GlassTop37 : GlassTop50 : DiagonalRight : Glass
+        CylinderHorizontal
+        Diagonal
+        DiagonalBackwardUp
+        DiagonalForward
+        DiagonalUpLeft
+        Etched
+        GlassBottom
+        GlassBottom37
+        GlassBottom37Bright
+        GlassBottom75
+        GlassBottomTop
+        GlassLeft20
+        GlassLeft37Bright
+        GlassSharpSmooth
+        GlassTop20Bright
+        GlassTop25
+        GlassTop25Percent
+        GlassTop30Percent
+        GlassTop33PercentAndBottom50Percent
+        GlassTop37Bright
+        GlassTop50Bright
+        GlassTop50_NonAdjustable
+        GlassTop75
+        GlassTopDownWithLightCenter
+        GlossyBottomFinish
+        GlossyEtch
+        Horizontal3D
+        HorizontalBorder
+        HorizontalBottomBias
+        HorizontalBottomProportional
+        HorizontalBumpLightAtLeft
+        HorizontalReverse
+        HorizontalSolid
+        HorizontalWithGlassLeft50
+        HorizontalWithGlassTop50
+        Linear
+        [Object]
+        PropertyPageBackground
+        RadialGradientCenter
+        RaisedAlt
+        Rounded
+        Rounded3
+        SolidAdjacent
+        Sunken
+        Vertical3D
+        Vertical3DBump
+        Vertical3DReflection
+        VerticalBottomTop
+        VerticalSkewed
+        VerticalWithGlassBumpLightAtBottom
+        VerticalWithGlassLeft50
+        VerticalWithGlassTop50
+        VerticalWithMiddle
+        VerticalWithMirror
+        WindowsVista
     End Enum
     Public Enum GradientAlignment
         [Default] = 0 : Element : Client : Form : Container
     End Enum
     Public Enum UIElementBorderStyle
         [Default] = 0 : None : Solid : Inset : Raised : Dotted : Dashed : InsetSoft : RaisedSoft : Etched : Rounded1 : Rounded1Etched : Rounded4 : Rounded4Thick : TwoColor : WindowsVista
+        [Custom]
+        Rectangular
+        Rounded2
+        Rounded3
+        RoundedSolid
+        RoundedSquare
+        RoundedThick
+        [Single]
+        SingleSoft
+        Square
+        Standard
+        SystemDefault
+        ThickSolid
+        TopBottom
+        UnderlineSolid
     End Enum
     Public Enum UIElementButtonStyle
         [Default] = 0 : Button : Button3D : Flat : Borderless : FlatBorderless : Office2003ToolbarButton : Office2007RibbonButton : PopupBorderless : PopupSoft : ScenicRibbonButton : Windows8Button : WindowsVistaButton : WindowsXPCommandButton : Classic
+        AppearanceBased
+        Automatic
+        BorderlessButton
+        BorderlessSegoe
+        Borland
+        Button3DOld
+        Button3DWhenSelected
+        ButtonControl
+        ButtonSoft
+        ButtonSoftExtended
+        ButtonSoftFill
+        ButtonSoftFlatMetro
+        ButtonSoftMask
+        ButtonUISettings
+        ComboBox
+        Falcon
+        FlatAlternate
+        FlatBottomBorder
+        FlatButton
+        FlatEdge
+        HotTrackButton
+        Layered
+        ListBoxButton
+        MiniButton
+        Office2000ToolbarButton
+        Office2003
+        Office2003Button
+        Office2003Toolbar
+        Office2007
+        Office2007Button
+        Office2007CalendarButton
+        Office2007CommandButton
+        Office2007RibbonToolBase
+        Office2007RibbonToolButton
+        Office2007ScrollbarButton
+        Office2010BackstageButton
+        Office2010BackstageControlButtonStyle
+        Office2010BlueButton
+        Office2010Button
+        Office2010ButtonDefault
+        Office2010ButtonFillWhite
+        Office2010ButtonSeamlessOnMouseOver
+        Office2010ButtonSeriesDefault
+        Office2010CalendarButton
+        Office2010ComboBox
+        Office2010CommandButton
+        Office2010RibbonFileMenuButton
+        Office2010RibbonFullSizeButton
+        Office2010ScrollbarButton
+        Office2010SplitButtonItemButtonArea
+        Office2010ToolbarButton
+        Office2013
+        Office2013Button
+        Office2013SquareButton
+        OfficeCommunicatorButton
+        OfficeXPButton
+        OfficeXPToolbar
+        OfficeXPToolbarButton
+        Popup
+        Rounded4Button
+        [Select]
+        SystemButtonStyle
+        VistaButton
+        VistaButtonControl
+        VistaCalendarButton
+        VistaCalendarCombo
+        VistaComboButton
+        VistaDropDown
+        VistaRectButton
+        VisualStudio2005Button
+        VisualStudio2005ButtonArea
+        VisualStudio2005ButtonPainter
+        VisualStudio2005DockTabButton
+        VisualStudio2005ToggleButton
+        VisualStudio2005ToolBar
+        VisualStudio2005ToolBarButton
+        VisualStudio2008Button
+        VisualStudio7PopupButton
+        Windows7Button
+        Windows7CalendarButton
+        WindowsVista
+        WindowsVistaCalendarButton
+        WindowsVistaConfirm
+        WindowsVistaToolbarButton
+        WindowsXP
+        WindowsXPButton
+        WindowsXPTaskbarButton
+        WindowsXPToolbarButton
+        WindowsXPToolbarComboButton
     End Enum
     Public Enum HAlign
         [Default] = 0 : Left : Center : Right
@@ -32,6 +191,7 @@ Namespace Infragistics.Win
     End Enum
     Public Enum Alpha
         [Default] = 0 : Opaque : Transparent : UseAlphaLevel
+        OutsideBorders
     End Enum
     <Flags()> Public Enum DrawPhase
         None = 0
@@ -56,24 +216,56 @@ Namespace Infragistics.Win
     End Enum
     Public Enum TextRenderingMode
         [Default] = 0 : GDI : GDIPlus
+        ClearTypeGridFit
+        GdiText
+        SystemDefault
     End Enum
     Public Enum TextTrimming
         [Default] = 0 : None : Character : Word : EllipsisCharacter : EllipsisWord : EllipsisPath
+        CharacterEllipsis
+        EllipsisCharacterWithLineLimit
+        NoneWithLineLimit
+        WordEllipsis
+        WordWithLineLimit
     End Enum
     Public Enum ValueListSortStyle
         None = 0 : Ascending : Descending : AscendingByValue : DescendingByValue
     End Enum
     Public Enum EmbeddableElementDisplayStyle
         [Default] = 0 : Standard : Office2000 : OfficeXP : Office2003 : VisualStudio2005 : Office2007 : WindowsVista : ScenicRibbon
+        Flat
+        FlatBorder
+        FlatBorderOnlyOnHot
+        FlatBorderless
+        Office2007Glass
+        Office2007Search
+        Office2007SquareBorder
+        Office2007VistaPanel
+        Office2010
+        StandardAllState
+        StandardAllStates
+        StandardInsetBorder
+        StrongBorders
+        System
+        ThemedListItem
+        ThemedSquare
+        VisualStudio2008
+        WindowsForms
     End Enum
     Public Enum ButtonDisplayStyle
         Always = 0 : OnMouseEnter : OnMouseHover : OnFocus : OnMouseEnterOrFocus : Never
+        OnRight
     End Enum
     Public Enum DropDownStyle
         [Default] = 0 : DropDown : DropDownList
     End Enum
     Public Enum HeaderStyle
         [Default] = 0 : Standard : XPThemed : WindowsXPCommand : WindowsVista : Office2007 : Office2010 : Office2013
+        Flat
+        StateButton
+        System
+        VisualStudio2005
+        XPClassic
     End Enum
     Public Enum ImageBackgroundStyle
         [Default] = 0 : Centered : Stretched : Tiled
@@ -642,6 +834,9 @@ Namespace Infragistics.Win
 
     Public Enum AlphaBlendMode
         [Default] = 0 : Disabled : Standard : Optimized
+        CoverersAlpha
+        Multiply
+        Opaque
     End Enum
     Public Class ImageAndTextUIElement : Inherits UIElement
         Public Class ImageAndTextDependentTextUIElement : Inherits TextUIElement
