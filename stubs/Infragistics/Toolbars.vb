@@ -229,13 +229,9 @@ Namespace Infragistics.Win.UltraWinToolbars
             Else
                 Shown.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
             End If
+            ' The manager clicks the tool on its shortcut; a menu item only shows the keys.
             Dim mi = TryCast(Shown, ToolStripMenuItem)
-            If mi IsNot Nothing AndAlso sp.Shortcut <> Shortcut.None Then
-                Try
-                    mi.ShortcutKeys = CType(sp.Shortcut, Keys)
-                Catch
-                End Try
-            End If
+            If mi IsNot Nothing AndAlso sp.Shortcut <> Shortcut.None Then mi.ShortcutKeyDisplayString = TypeDescriptor.GetConverter(GetType(Keys)).ConvertToString(CType(sp.Shortcut, Keys))
         End Sub
     End Class
 
@@ -713,10 +709,45 @@ Namespace Infragistics.Win.UltraWinToolbars
                 Return _container
             End Get
             Set(value As Control)
+                If _container IsNot Nothing Then
+                    RemoveHandler _container.ParentChanged, AddressOf HookForm
+                    RemoveHandler _container.HandleCreated, AddressOf HookForm
+                End If
                 _container = value
+                If value IsNot Nothing Then
+                    AddHandler value.ParentChanged, AddressOf HookForm
+                    AddHandler value.HandleCreated, AddressOf HookForm
+                    HookForm(value, EventArgs.Empty)
+                End If
                 RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(New PropChangeInfo(Me, PropertyIds.DockWithinContainer, Nothing)))
             End Set
         End Property
+
+        Private _form As Form
+        ''' <summary>Listens to the keys of the container's form, for the tools' shortcuts.</summary>
+        Private Sub HookForm(sender As Object, e As EventArgs)
+            Dim f = If(TryCast(_container, Form), _container?.FindForm)
+            If f Is _form Then Return
+            If _form IsNot Nothing Then RemoveHandler _form.KeyDown, AddressOf FormKeyDown
+            _form = f
+            If f IsNot Nothing Then
+                f.KeyPreview = True
+                AddHandler f.KeyDown, AddressOf FormKeyDown
+            End If
+        End Sub
+        ''' <summary>A key matching a visible, enabled tool's shortcut clicks the tool.</summary>
+        Private Sub FormKeyDown(sender As Object, e As KeyEventArgs)
+            If e.Handled OrElse e.KeyData = Keys.None Then Return
+            For Each t In Tools
+                Dim sp = t.SharedPropsInternal
+                If sp.Shortcut <> Shortcut.None AndAlso CType(sp.Shortcut, Keys) = e.KeyData AndAlso sp.Enabled AndAlso sp.Visible AndAlso
+                   (TypeOf t Is ButtonTool OrElse TypeOf t Is StateButtonTool) Then
+                    e.Handled = True
+                    OnToolClick(t)
+                    Return
+                End If
+            Next
+        End Sub
         Public Property DockWithinContainerBaseType As Type
 
         Friend Sub Adopt(t As ToolBase)
