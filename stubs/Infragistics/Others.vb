@@ -764,16 +764,72 @@ Namespace Infragistics.Win.AppStyling.Runtime
 End Namespace
 
 Namespace Infragistics.Win.UltraWinDataSource
-    ''' <summary>A data source of bands and columns defined in the designer; rows are kept in a DataTable.</summary>
+    Public Class UltraDataColumn
+        Public Sub New(key As String)
+            Me.Key = key
+        End Sub
+        Public Property Key As String
+        Public Property DataType As Type = GetType(String)
+        Public Property DefaultValue As Object
+        Public Property AllowDBNull As DefaultableBoolean
+        Public Property [ReadOnly] As DefaultableBoolean
+        Public Property Tag As Object
+    End Class
+    Public Class UltraDataColumnsCollection
+        Inherits KeyedItems(Of UltraDataColumn)
+        Public Overloads Function Add(key As String) As UltraDataColumn
+            Dim c As New UltraDataColumn(key)
+            Add(c)
+            Return c
+        End Function
+        Public Overloads Function Add(key As String, dataType As Type) As UltraDataColumn
+            Dim c As New UltraDataColumn(key) With {.DataType = dataType}
+            Add(c)
+            Return c
+        End Function
+    End Class
+    Public Class UltraDataBand
+        Public Property Key As String = "Band 0"
+        Public ReadOnly Property Columns As New UltraDataColumnsCollection
+    End Class
+
+    ''' <summary>
+    ''' A data source of designer-made columns: a grid bound to it shows those columns, over rows
+    ''' kept in a DataTable.
+    ''' </summary>
     Public Class UltraDataSource
         Inherits Component
-        Implements ISupportInitialize
+        Implements ISupportInitialize, IListSource
+        Private _table As DataTable
         Public Sub New()
         End Sub
         Public Sub New(container As IContainer)
             container?.Add(Me)
         End Sub
-        Public ReadOnly Property Table As New DataTable
+        Public ReadOnly Property Band As New UltraDataBand
+        Public ReadOnly Property Table As DataTable
+            Get
+                If _table Is Nothing Then
+                    _table = New DataTable(Band.Key)
+                    AddHandler Band.Columns.CollectionChanged, Sub() SyncColumns()
+                End If
+                SyncColumns()
+                Return _table
+            End Get
+        End Property
+        Private Sub SyncColumns()
+            If _table Is Nothing Then Return
+            For Each c In Band.Columns
+                If _table.Columns.Contains(c.Key) Then Continue For
+                Dim dc = _table.Columns.Add(c.Key, If(c.DataType, GetType(String)))
+                If c.DefaultValue IsNot Nothing Then
+                    Try
+                        dc.DefaultValue = Convert.ChangeType(c.DefaultValue, dc.DataType)
+                    Catch ex As Exception
+                    End Try
+                End If
+            Next
+        End Sub
         Public ReadOnly Property Rows As DataRowCollection
             Get
                 Return Table.Rows
@@ -782,6 +838,15 @@ Namespace Infragistics.Win.UltraWinDataSource
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            SyncColumns()
         End Sub
+        Private ReadOnly Property ContainsListCollection As Boolean Implements IListSource.ContainsListCollection
+            Get
+                Return False
+            End Get
+        End Property
+        Private Function GetList() As IList Implements IListSource.GetList
+            Return CType(Table.DefaultView, IList)
+        End Function
     End Class
 End Namespace
