@@ -110,6 +110,59 @@ Namespace Infragistics.Win.UltraWinGrid
 #Region "Layout"
     ''' <summary>Settings for all bands, kept and applied to the DataGridView where it has a like member.</summary>
     Public Class UltraGridOverride
+        Public Property AllowAddNew As AllowAddNew
+        Public Property AllowColMoving As AllowColMoving
+        Public Property AllowColSwapping As AllowColSwapping
+        Public Property AllowGroupBy As DefaultableBoolean
+        Public Property AllowGroupMoving As AllowGroupMoving
+        Public Property AllowGroupSwapping As AllowGroupSwapping
+        Public Property AllowRowSummaries As AllowRowSummaries
+        Public Property BorderStyleFilterCell As UIElementBorderStyle
+        Public Property BorderStyleSpecialRowSeparator As UIElementBorderStyle
+        Public Property CardAreaAppearance As New Appearance
+        Public Property CellDisplayStyle As CellDisplayStyle
+        Public Property FilterClearButtonLocation As FilterClearButtonLocation
+        Public Property FilterComparisonStyle As FilterComparisonStyle
+        Public Property FilterComparisonType As FilterComparisonType
+        Public Property FilterEvaluationTrigger As FilterEvaluationTrigger
+        Public Property FilterOperatorDefaultValue As FilterOperatorDefaultValue
+        Public Property FixedHeaderIndicator As FixedHeaderIndicator
+        Public Property GroupByColumnsHidden As Object
+        Public Property GroupByRowAppearance As New Appearance
+        Public Property GroupByRowInitialExpansionState As GroupByRowInitialExpansionState
+        Public Property GroupBySummaryDisplayStyle As GroupBySummaryDisplayStyle
+        Public Property GroupBySummaryValueAppearance As New Appearance
+        Public Property HeaderPlacement As HeaderPlacement
+        Public Property HotTrackHeaderAppearance As New Appearance
+        Public Property NullText As String
+        Public Property RowFilterAction As RowFilterAction
+        Public Property RowFilterMode As RowFilterMode
+        Public Property RowPreviewAppearance As New Appearance
+        Public Property RowSizingArea As RowSizingArea
+        Public Property RowSizingAutoMaxLines As Integer
+        Public Property SelectTypeCell As SelectType
+        Public Property SelectTypeCol As SelectType
+        Private _selectRow As SelectType
+        ''' <summary>Single (or none) lets one row be selected at a time; the others several.</summary>
+        Public Property SelectTypeRow As SelectType
+            Get
+                Return _selectRow
+            End Get
+            Set(value As SelectType)
+                _selectRow = value
+                If Grid IsNot Nothing Then Grid.MultiSelect = Not (value = SelectType.Single OrElse value = SelectType.SingleAutoDrag OrElse value = SelectType.None)
+            End Set
+        End Property
+        Public Property SelectedCellAppearance As New Appearance
+        Public Property SpecialRowSeparator As SpecialRowSeparator
+        Public Property SpecialRowSeparatorAppearance As New Appearance
+        Public Property SpecialRowSeparatorHeight As Integer
+        Public Property SummaryDisplayArea As Object
+        Public Property SummaryFooterCaptionVisible As DefaultableBoolean
+        Public Property SummaryFooterSpacingAfter As Integer
+        Public Property SummaryFooterSpacingBefore As Integer
+        Public Property TemplateAddRowAppearance As New Appearance
+        Public Property WrapHeaderText As DefaultableBoolean
         Friend Grid As UltraGrid
         Public Property ActiveCellBorderThickness As Integer
         Public Property AllowColSizing As AllowColSizing
@@ -215,6 +268,13 @@ Namespace Infragistics.Win.UltraWinGrid
 
     ''' <summary>Layout of the grid: its bands and the settings for all of them.</summary>
     Public Class UltraGridLayout
+        Public Property BorderStyleCaption As UIElementBorderStyle
+        Public Property ColumnChooserEnabled As DefaultableBoolean
+        Public Property PriorityScrolling As Boolean
+        Public Property ScrollBarLook As Object
+        Public Property Scrollbars As Scrollbars
+        Public Property SplitterBarVerticalAppearance As New Appearance
+        Public Property UseFixedHeaders As Boolean
         Friend ReadOnly Grid As UltraGrid
         Friend Sub New(grid As UltraGrid)
             Me.Grid = grid
@@ -319,6 +379,12 @@ Namespace Infragistics.Win.UltraWinGrid
 
 #Region "Bands and columns"
     Public Class UltraGridBand
+        Public Property AutoPreviewMaxLines As Integer
+        Public Property Indentation As Integer
+        Public Property IndentationGroupByRow As Integer
+        Public Property IndentationGroupByRowExpansionIndicator As Integer
+        Public Property RowLayoutStyle As RowLayoutStyle
+        Public Property SummaryFooterCaption As String
         Public Sub New(key As String, parentIndex As Integer)
             Me.Key = key : ParentIndex = parentIndex
             Columns = New ColumnsCollection(Me)
@@ -441,6 +507,12 @@ Namespace Infragistics.Win.UltraWinGrid
 
     ''' <summary>A column of a band; its settings go onto the DataGridView column that shows it.</summary>
     Public Class UltraGridColumn
+        Public Property AllowRowSummaries As AllowRowSummaries
+        Public Property AutoCompleteMode As AutoCompleteMode
+        Public Property AutoSizeEdit As DefaultableBoolean
+        Public Property CellDisplayStyle As CellDisplayStyle
+        Public Property DefaultCellValue As String
+        Public Property LockedWidth As Boolean
         Public Sub New(key As String)
             Me.Key = key
             Header = New ColumnHeader With {.Column_ = Me}

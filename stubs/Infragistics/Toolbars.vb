@@ -85,6 +85,7 @@ Namespace Infragistics.Win.UltraWinToolbars
 
     ''' <summary>Properties that every instance of a tool key shares.</summary>
     Public Class SharedProps
+        Public Property MinWidth As Integer
         Friend Tool As ToolBase
         Public Sub New()
             AppearancesSmall = New AppearancesHolder With {.Owner = Me}
@@ -507,6 +508,7 @@ Namespace Infragistics.Win.UltraWinToolbars
 
 #Region "Toolbars"
     Public Class ToolbarSettings
+        Public Property PopupStyle As PopupStyle
         Friend Owner As Object
         Public Property AllowCustomize As DefaultableBoolean
         Public Property AllowHiding As DefaultableBoolean
@@ -650,6 +652,9 @@ Namespace Infragistics.Win.UltraWinToolbars
     Public Class UltraToolbarsManager
         Inherits Component
         Implements ISupportInitialize
+        Public Property Enabled As Boolean = True
+        Public Property FormDisplayStyle As FormDisplayStyle
+        Public Property ShowToolTips As Boolean = True
 
         Public Event ToolClick As EventHandler(Of ToolClickEventArgs)
         Public Event ToolValueChanged As EventHandler(Of ToolEventArgs)

@@ -276,6 +276,7 @@ Namespace Infragistics.Win
     ''' <summary>Font settings of an appearance. Values are strings as the designer writes them.</summary>
     <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class FontData
+        Public Property Strikeout As Object
         Public Property Name As String
         Public Property SizeInPoints As Single
         Public Property BoldAsString As String = ""
@@ -350,6 +351,8 @@ Namespace Infragistics.Win
     <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class Appearance
         Inherits AppearanceBase
+        Public Property ImageBackgroundDisabled As Object
+        Public Property ImageBackgroundOrigin As Integer
         Private _backColor As Color = Color.Empty, _foreColor As Color = Color.Empty, _image As Object
         Public Sub New()
         End Sub
@@ -667,6 +670,7 @@ Namespace Infragistics.Win
 
 #Region "Value lists"
     Public Class ValueListItem
+        Public Property CheckState As System.Windows.Forms.CheckState
         Public Sub New()
         End Sub
         Public Sub New(dataValue As Object)
