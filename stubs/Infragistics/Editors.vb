@@ -116,6 +116,9 @@ Namespace Infragistics.Win.UltraWinEditors
         End Property
         Public Property NullText As String = ""
         Public Property NullTextAppearance As New Appearance
+        Public Property AlphaBlendMode As AlphaBlendMode
+        Public Property StyleLibraryName As String = ""
+        Public Property TabNavigation As UltraWinMaskedEdit.MaskedEditTabNavigation
         Public Property UseAppStyling As Boolean = True
         Public Property UseOsThemes As DefaultableBoolean
         Public Property UseFlatMode As DefaultableBoolean
@@ -290,6 +293,10 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Property Nullable As Boolean = True
         Public Property ButtonAppearance As New Appearance
         Public Property SelectionStart As Integer
+        Public Property AlphaBlendMode As AlphaBlendMode
+        Public Property SpinIncrement As Object
+        Public Property DropDownCalendarAlignment As DropDownListAlignment
+        Public Property AlwaysInEditMode As Boolean
         Public Property SelectionLength As Integer
         ''' <summary>A picker has no text selection; the focus goes to it.</summary>
         Public Sub SelectAll()
@@ -478,6 +485,13 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Property BorderStyle As UIElementBorderStyle
         Public Property StyleSetName As String = ""
         Public Property ItemAppearance As New Appearance
+        Public Property AlphaBlendMode As AlphaBlendMode
+        Public Property ButtonAppearance As New Appearance
+        Public Property NullTextAppearance As New Appearance
+        Public Property DropDownButtonAlignment As ButtonAlignment
+        Public Property AutoSuggestFilterMode As AutoSuggestFilterMode
+        Public Property SyncWithCurrencyManager As Boolean = True
+        Public Property ShowOverflowIndicator As Boolean
         Public Property DropDownListWidth As Integer
             Get
                 Return DropDownWidth

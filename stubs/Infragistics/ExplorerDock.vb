@@ -357,6 +357,17 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Public Property ImageSizeLarge As Size
         Public Property ImageSizeSmall As Size
         Public Property ShowDefaultContextMenu As Boolean
+        Public Property ColumnSpacing As Integer
+        Public Property ColumnCount As Integer
+        Public Property NavigationSplitterAppearance As New Appearance
+        Public Property NavigationOverflowButtonAreaAppearance As New Appearance
+        Public Property NavigationMaxGroupHeaders As Integer
+        Public Property NavigationCurrentGroupAreaHeaderVisible As Boolean
+        Public Property NavigationAllowGroupReorder As Boolean
+        Public Property AnimationSpeed As AnimationSpeed
+        Public Property AutoScrollStyle As AutoScrollStyle
+        Public Property UseFlatMode As DefaultableBoolean
+        Public Property StyleSetName As String = ""
         Public Property ScrollBarLook As Object
         Public Shadows Property BorderStyle As UIElementBorderStyle
         Public Property ActiveItem As UltraExplorerBarItem
@@ -588,6 +599,9 @@ Namespace Infragistics.Win.UltraWinDock
         Public Property WindowStyle As WindowStyle
         Public Property ShowCloseButton As Boolean = True
         Public Property ShowPinButton As Boolean = True
+        Public Property ShowMenuButton As DefaultableBoolean
+        Public Property LayoutStyle As DockAreaLayoutStyle
+        Public Property Enabled As Boolean = True
         Public Function DockControls(controls As Control(), location As DockedLocation) As DockableControlPane
             Dim pane As DockableControlPane = Nothing
             For Each c In controls

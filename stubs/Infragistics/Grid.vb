@@ -325,11 +325,11 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property RowConnectorStyle As RowConnectorStyle
         Public Property MaxColScrollRegions As Integer
         Public Property MaxRowScrollRegions As Integer
-        Public Property ScrollStyle As Integer
-        Public Property ScrollBounds As Integer
+        Public Property ScrollStyle As ScrollStyle
+        Public Property ScrollBounds As ScrollBounds
         Public Property TabNavigation As Integer
         Public Property ViewStyle As Integer
-        Public Property ViewStyleBand As Integer
+        Public Property ViewStyleBand As ViewStyleBand
         Public Property CaptionVisible As DefaultableBoolean
         Public Property CaptionAppearance As New Appearance
         Public Property EmptyRowSettings As Object
@@ -1268,6 +1268,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property DrawFilter As IUIElementDrawFilter
         Public Property CreationFilter As IUIElementCreationFilter
         Public Property SyncWithCurrencyManager As Boolean = True
+        Public Property ExitEditModeOnLeave As Boolean = True
         Public Property TextRenderingMode As TextRenderingMode
         Public Property StyleSetName As String = ""
         Public Property StyleLibraryName As String = ""

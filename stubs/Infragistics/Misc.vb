@@ -65,6 +65,7 @@ Namespace Infragistics.Win.Misc
         Public Property WrapText As Boolean = True
         Public Property ImageSize As Size = New Size(16, 16)
         Public Property BorderStyleInner As UIElementBorderStyle
+        Public Property AlphaBlendMode As AlphaBlendMode
         Public Property StyleSetName As String = ""
         Public Property StyleLibraryName As String = ""
         Public Property InnerBorderPadding As Size
@@ -196,6 +197,11 @@ Namespace Infragistics.Win.Misc
         Public Property UseHotTracking As DefaultableBoolean
         Public Property UseFlatMode As DefaultableBoolean
         Public Property ShowFocusRect As Boolean = True
+        Public Property ImageTransparentColor As Color
+        Public Property ColorModel As Object
+        Public Property BorderStyleOuter As UIElementBorderStyle
+        Public Property BorderStyleInner As UIElementBorderStyle
+        Public Property InnerBorderPadding As Size
         Public Property ShowOutline As Boolean = True
         Public Property WrapText As Boolean = True
         Public Property ImageSize As Size = New Size(16, 16)
@@ -216,6 +222,9 @@ Namespace Infragistics.Win.Misc
         Public Event DroppingDown As CancelEventHandler
         Public Event ClosedUp As EventHandler
         Public Property ShowDropDownArrow As Boolean = True
+        Public Property PopupItemKey As String
+        Public Property PopupItemProvider As Object
+        Public Property RightAlignPopup As DefaultableBoolean
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
             Dim menu = TryCast(PopupItem, ContextMenuStrip)
@@ -259,6 +268,8 @@ Namespace Infragistics.Win.Misc
         Public Property ViewStyle As GroupBoxViewStyle
         Public Property HeaderPosition As GroupBoxHeaderPosition
         Public Property HeaderBorderStyle As UIElementBorderStyle
+        Public Property UseMnemonic As Boolean = True
+        Public Property TextRenderingMode As TextRenderingMode
         Public Property BorderStyle As Integer
         Public Property UseAppStyling As Boolean = True
         Public Property UseOsThemes As DefaultableBoolean

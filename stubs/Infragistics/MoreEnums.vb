@@ -178,3 +178,115 @@ Namespace Infragistics.Win.UltraWinToolbars
         Office2007
     End Enum
 End Namespace
+
+Namespace Infragistics.Win
+    Public Enum ButtonAlignment
+        [Default] = 0
+        Left
+        Right
+    End Enum
+    Public Enum AutoSuggestFilterMode
+        [Default] = 0
+        Contains
+    End Enum
+    Public Enum DropDownListAlignment
+        [Default] = 0
+        Right
+    End Enum
+End Namespace
+
+Namespace Infragistics.Win.UltraWinMaskedEdit
+    Public Enum MaskedEditTabNavigation
+        NextControl = 0
+        Field
+        NextSection
+    End Enum
+End Namespace
+
+Namespace Infragistics.Win.UltraWinTabControl
+    Public Enum NavigationStyle
+        [Default] = 0
+        SelectOnHoverEnhanced
+    End Enum
+End Namespace
+
+Namespace Infragistics.Win.UltraWinTabs
+    Public Enum TabCloseButtonAlignment
+        [Default] = 0
+        TabLeft
+    End Enum
+    Public Enum TextOrientation
+        [Default] = 0
+        Horizontal
+        HorizontalLeftAlign
+    End Enum
+End Namespace
+
+Namespace Infragistics.Win.UltraWinTree
+    Public Enum HideExpansionIndicators
+        [Default] = 0
+        Always
+        [Auto]
+        Check
+        [False]
+        Leaves
+        Never
+        ReserveSpaceForIndicators
+        [True]
+    End Enum
+    Public Enum ScrollBounds
+        [Default] = 0
+        ScrollToFill
+        ScrollToLastItem
+    End Enum
+End Namespace
+
+Namespace Infragistics.Win.UltraWinExplorerBar
+    Public Enum AnimationSpeed
+        [Default] = 0
+        Fast
+        VeryHigh
+    End Enum
+    Public Enum AutoScrollStyle
+        [Default] = 0
+        None
+    End Enum
+End Namespace
+
+Namespace Infragistics.Win.UltraWinDock
+    Public Enum DockAreaLayoutStyle
+        [Default] = 0
+        FillContainer
+    End Enum
+End Namespace
+
+Namespace Infragistics.Win.UltraWinGrid
+    Public Enum ScrollBounds
+        [Default] = 0
+    End Enum
+    Public Enum ScrollStyle
+        [Default] = 0
+        Immediate
+    End Enum
+    Public Enum ViewStyleBand
+        [Default] = 0
+        Horizontal
+        OutlookGroupBy
+        Vertical
+    End Enum
+    Public Enum SummaryPosition
+        [Default] = 0
+        Center
+        Right
+        RightBottom
+        UseSummaryPositionColumn
+    End Enum
+    <Flags> Public Enum SummaryDisplayAreas
+        None = 0
+        BottomFixed = 1
+        GroupByRowsFooter = 2
+        HideDataRowFooters = 4
+        InGroupByRows = 8
+        RootRowsFootersOnly = 16
+    End Enum
+End Namespace

@@ -84,6 +84,8 @@ Namespace Infragistics.Win.UltraWinTabbedMdi
         Public Property ViewStyle As Integer
         Public Property UseAppStyling As Boolean = True
         Public Property Enabled As Boolean = True
+        Public Property UseOsThemes As DefaultableBoolean
+        Public Property Appearance As New Appearance
         Public Property MdiParent As Form
             Get
                 Return _parent
@@ -394,6 +396,20 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property TextRenderingMode As TextRenderingMode
         Public Property ViewStyle As Integer
         Public Property NodeConnectorStyle As Integer
+        Public Property NodeConnectorColor As Color
+        Public Property ImageTransparentColor As Color
+        Public Property HideExpansionIndicators As HideExpansionIndicators
+        Public Property ScrollBounds As ScrollBounds
+        Public Property AutoScrollHorizontal As DefaultableBoolean
+        Public Property IncludeCollapsedDescendantsOnRangeSelection As DefaultableBoolean
+        Public Property AllowKeyboardSearch As Boolean = True
+        Public Property AllowAutoDragScrolling As Boolean = True
+        Public Property ScrollBarLook As Object
+        Public Property ExpansionIndicatorSize As Size
+        Public Property ExpansionIndicatorPadding As Integer
+        Public Property ExpansionIndicatorImageExpanded As Image
+        Public Property ExpansionIndicatorImageCollapsed As Image
+        Public Property UpdateMode As Integer
         Public Shadows Property BorderStyle As UIElementBorderStyle
         Public Property ActiveNode As UltraTreeNode
             Get
@@ -612,6 +628,12 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property TextRenderingMode As TextRenderingMode
         Public Property DrawFilter As IUIElementDrawFilter
         Public Property MainColumnText As String
+        Public Property GroupHeaderMargins As New Margins
+        Public Property GroupAppearance As New Appearance
+        Public Property AutoKeyboardSearch As Boolean = True
+        Public ReadOnly Property ViewSettingsIcons As New ViewSettingsDetails
+        Public ReadOnly Property ViewSettingsTiles As New ViewSettingsDetails
+        Public ReadOnly Property ViewSettingsList As New ViewSettingsDetails
         Public Shadows Property BorderStyle As UIElementBorderStyle
         Private _view As UltraListViewStyle
         Public Shadows Property View As UltraListViewStyle

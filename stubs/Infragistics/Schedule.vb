@@ -26,7 +26,6 @@ Namespace Infragistics.Win.UltraWinSchedule
         Public Property NonAutoSizeHeight As Integer
         Public Property NullDateLabel As String = ""
         Public Property YearScrollButtonsVisible As DefaultableBoolean
-        Public Property AlphaBlendMode As AlphaBlendMode
         Public Property AllowNull As Boolean
             Get
                 Return Nullable

@@ -294,6 +294,24 @@ Namespace Infragistics.Win.UltraWinTabControl
         Public Property ViewStyle As ViewStyle
         Public Property Style As UltraTabControlStyle
         Public Property TabButtonStyle As UIElementButtonStyle
+        Public Property UseHotTracking As DefaultableBoolean
+        Public Property UseFlatMode As DefaultableBoolean
+        Public Property MaxVisibleTabRows As Integer
+        Public Property ScrollButtonStyle As UIElementButtonStyle
+        Public Property NavigationStyle As NavigationStyle
+        Public Property AllowTabClosing As Boolean
+        Public Property AllowTabMoving As Boolean
+        Public Property TextOrientation As UltraWinTabs.TextOrientation
+        Public Property ShowPartialTabs As DefaultableBoolean
+        Public Property TabCloseButtonAlignment As UltraWinTabs.TabCloseButtonAlignment
+        Public Property BackColorInternal As Color
+            Get
+                Return BackColor
+            End Get
+            Set(value As Color)
+                If value <> Color.Empty Then BackColor = value
+            End Set
+        End Property
         Public Property InterTabSpacing As DefaultableInteger
         Public Property InterRowSpacing As DefaultableInteger
         Public Property SpaceBeforeTabs As DefaultableInteger

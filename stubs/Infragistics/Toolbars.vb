@@ -917,6 +917,8 @@ Namespace Infragistics.Win.UltraWinToolbars
             End Set
         End Property
         Public Property Appearance As New Appearance
+        Public Property InitialResizeAreaExtent As Integer
+        Public Property UseAppStyling As Boolean = True
         Friend Sub Rebuild()
             For Each c In Controls.OfType(Of ToolStrip).ToList
                 Controls.Remove(c) : c.Dispose()

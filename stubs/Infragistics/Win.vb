@@ -442,6 +442,10 @@ Namespace Infragistics.Win
             _backColor = Color.Empty : _foreColor = Color.Empty : _image = Nothing : BackColor2 = Color.Empty : BorderColor = Color.Empty
             FontData.Reset() : Changed()
         End Sub
+        ''' <summary>Appearances hold no unmanaged resources; kept for callers that release them.</summary>
+        Public Sub Dispose()
+            _image = Nothing
+        End Sub
         Public Sub ResetImage()
             Image = Nothing
         End Sub
