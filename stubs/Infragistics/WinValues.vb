@@ -61,7 +61,10 @@ Namespace Infragistics.Win
         End Sub
         Public Property Value As Appearance
             Get
-                If _value Is Nothing Then Value = New Appearance
+                If _value Is Nothing Then
+                    _value = New Appearance
+                    AddHandler _value.PropertyChanged, AddressOf Apply
+                End If
                 Return _value
             End Get
             Set(v As Appearance)
