@@ -52,25 +52,34 @@ Public Class CoreUICiselnikyTests
 
         ' Add: the ID is reserved as a row, then the dialog fills it.
         Dim NewID As Integer = Core.NETCore.Database.NewID("a_Ciselnik")
-        Dim Add As New Core.Ciselniky.Add_Polozka(NewID, 20, True)
-        Find(Of Control)(Add, "TxtVal_1").Text = "bal"
-        Find(Of Control)(Add, "TxtVal_2").Text = "balení"
-        CloseWith(Add, DialogResult.OK)
-        Assert.Equal("bal", Value("SELECT Val_1 FROM a_Ciselnik WHERE ID = @ID", NewID))
-        Assert.Equal(20, CInt(Value("SELECT CiselnikID FROM a_Ciselnik WHERE ID = @ID", NewID)))
+        Try
+            Dim Add As New Core.Ciselniky.Add_Polozka(NewID, 20, True)
+            Find(Of Control)(Add, "TxtVal_1").Text = "bal"
+            Find(Of Control)(Add, "TxtVal_2").Text = "balení"
+            CloseWith(Add, DialogResult.OK)
+            Assert.Equal("bal", Value("SELECT Val_1 FROM a_Ciselnik WHERE ID = @ID", NewID))
+            Assert.Equal(20, CInt(Value("SELECT CiselnikID FROM a_Ciselnik WHERE ID = @ID", NewID)))
 
-        ' Edit
-        Dim Edit As New Core.Ciselniky.Add_Polozka(NewID, 20, False)
-        Assert.Equal("bal", Find(Of Control)(Edit, "TxtVal_1").Text)
-        Find(Of Control)(Edit, "TxtVal_2").Text = "balík"
-        CloseWith(Edit, DialogResult.OK)
-        Assert.Equal("balík", Value("SELECT Val_2 FROM a_Ciselnik WHERE ID = @ID", NewID))
+            ' Edit
+            Dim Edit As New Core.Ciselniky.Add_Polozka(NewID, 20, False)
+            Assert.Equal("bal", Find(Of Control)(Edit, "TxtVal_1").Text)
+            Find(Of Control)(Edit, "TxtVal_2").Text = "balík"
+            CloseWith(Edit, DialogResult.OK)
+            Assert.Equal("balík", Value("SELECT Val_2 FROM a_Ciselnik WHERE ID = @ID", NewID))
 
-        ' Delete: a new item whose dialog is cancelled is removed.
-        Dim Cancelled As Integer = Core.NETCore.Database.NewID("a_Ciselnik")
-        CloseWith(New Core.Ciselniky.Add_Polozka(Cancelled, 20, True), DialogResult.Cancel)
-        Assert.Equal(0, CInt(Value("SELECT COUNT(*) FROM a_Ciselnik WHERE ID = @ID", Cancelled)))
-        Assert.Equal(1, CInt(Value("SELECT COUNT(*) FROM a_Ciselnik WHERE ID = @ID", NewID)))
+            ' Delete: a new item whose dialog is cancelled is removed.
+            Dim Cancelled As Integer = Core.NETCore.Database.NewID("a_Ciselnik")
+            CloseWith(New Core.Ciselniky.Add_Polozka(Cancelled, 20, True), DialogResult.Cancel)
+            Assert.Equal(0, CInt(Value("SELECT COUNT(*) FROM a_Ciselnik WHERE ID = @ID", Cancelled)))
+            Assert.Equal(1, CInt(Value("SELECT COUNT(*) FROM a_Ciselnik WHERE ID = @ID", NewID)))
+        Finally
+            ' The seeded lists stay as the other tests expect them.
+            Using cn = Core.NETCore.Database.Connection
+                Dim cm As New SqlCommand("DELETE FROM a_Ciselnik WHERE ID = @ID", cn)
+                cm.Parameters.AddWithValue("@ID", NewID)
+                cm.ExecuteNonQuery()
+            End Using
+        End Try
     End Sub
 
 End Class
