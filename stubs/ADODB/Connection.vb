@@ -6,6 +6,7 @@
 Public Class Connection
 
     Private iSql As SqlConnection
+    Private Const MaxSeconds As Integer = Integer.MaxValue \ 1000
 
     ''' <summary>Seconds that Open waits for the server.</summary>
     Public Property ConnectionTimeout As Integer = 15
@@ -47,14 +48,15 @@ Public Class Connection
         Next
         If Not String.IsNullOrEmpty(UserID) Then sb.UserID = UserID
         If Not String.IsNullOrEmpty(Password) Then sb.Password = Password
-        sb.ConnectTimeout = ConnectionTimeout
+        ' SqlClient waits in milliseconds held in an Integer: 047's 5000000 seconds would overflow.
+        sb.ConnectTimeout = Math.Min(ConnectionTimeout, MaxSeconds)
         Return sb.ConnectionString
     End Function
 
     ''' <summary>A SqlClient command on this connection, with its timeout.</summary>
     Friend Function CreateSqlCommand(ByVal Text As String) As SqlCommand
         If iSql Is Nothing Then Throw New InvalidOperationException("The connection is not open.")
-        Return New SqlCommand(Text, iSql) With {.CommandTimeout = CommandTimeout}
+        Return New SqlCommand(Text, iSql) With {.CommandTimeout = Math.Min(CommandTimeout, MaxSeconds)}
     End Function
 
 End Class

@@ -175,14 +175,17 @@ Public Class Recordset
         Return m.Groups(1).Value
     End Function
 
-    ''' <summary>Field indexes of the table's primary key, or else of its ID column.</summary>
+    ''' <summary>
+    ''' Field indexes of the table's primary key, or else of its ID column. Names are compared
+    ''' without regard to case, as the server compares them.
+    ''' </summary>
     Private Function KeyColumns(ByVal Table As String) As List(Of Integer)
         Dim name As String = Regex.Replace(Table, ".*\.\s*", "").Trim("["c, "]"c)
         Dim keys As New List(Of Integer)
         Using cmd As SqlCommand = iCon.CreateSqlCommand(
                 "SELECT k.COLUMN_NAME FROM INFORMATION_SCHEMA.TABLE_CONSTRAINTS t " &
                 "JOIN INFORMATION_SCHEMA.KEY_COLUMN_USAGE k ON k.CONSTRAINT_NAME = t.CONSTRAINT_NAME AND k.TABLE_NAME = t.TABLE_NAME " &
-                "WHERE t.CONSTRAINT_TYPE = 'PRIMARY KEY' AND t.TABLE_NAME = @t")
+                "WHERE t.CONSTRAINT_TYPE = 'PRIMARY KEY' AND LOWER(t.TABLE_NAME) = LOWER(@t)")
             cmd.Parameters.AddWithValue("@t", name)
             Using rd As SqlDataReader = cmd.ExecuteReader()
                 While rd.Read()
