@@ -46,26 +46,26 @@ Public Class CoreUICiselnikyTests
             Polozky.Show()
             Application.DoEvents()
             Dim Grd = Find(Of Core.IxleZaGrid)(Polozky, "GrdCiselnik")
-            Assert.Contains(2, Grd.IDs())
-            Assert.Equal("kilogram", Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = 2).Cells("Val_2").Value)
+            Dim Kilogram = Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = 4)
+            Assert.Equal("kg", Kilogram.Cells("Val_2").Value)
         End Using
 
         ' Add: the ID is reserved as a row, then the dialog fills it.
         Dim NewID As Integer = Core.NETCore.Database.NewID("a_Ciselnik")
         Try
             Dim Add As New Core.Ciselniky.Add_Polozka(NewID, 20, True)
-            Find(Of Control)(Add, "TxtVal_1").Text = "bal"
-            Find(Of Control)(Add, "TxtVal_2").Text = "balení"
+            Find(Of Control)(Add, "TxtVal_1").Text = "balení"
+            Find(Of Control)(Add, "TxtVal_2").Text = "bal"
             CloseWith(Add, DialogResult.OK)
-            Assert.Equal("bal", Value("SELECT Val_1 FROM a_Ciselnik WHERE ID = @ID", NewID))
+            Assert.Equal("balení", Value("SELECT Val_1 FROM a_Ciselnik WHERE ID = @ID", NewID))
             Assert.Equal(20, CInt(Value("SELECT CiselnikID FROM a_Ciselnik WHERE ID = @ID", NewID)))
 
             ' Edit
             Dim Edit As New Core.Ciselniky.Add_Polozka(NewID, 20, False)
-            Assert.Equal("bal", Find(Of Control)(Edit, "TxtVal_1").Text)
-            Find(Of Control)(Edit, "TxtVal_2").Text = "balík"
+            Assert.Equal("balení", Find(Of Control)(Edit, "TxtVal_1").Text)
+            Find(Of Control)(Edit, "TxtVal_1").Text = "balík"
             CloseWith(Edit, DialogResult.OK)
-            Assert.Equal("balík", Value("SELECT Val_2 FROM a_Ciselnik WHERE ID = @ID", NewID))
+            Assert.Equal("balík", Value("SELECT Val_1 FROM a_Ciselnik WHERE ID = @ID", NewID))
 
             ' Delete: a new item whose dialog is cancelled is removed.
             Dim Cancelled As Integer = Core.NETCore.Database.NewID("a_Ciselnik")

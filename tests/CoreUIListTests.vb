@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 
 ''' <summary>
 ''' The controls that every list rests on (062 Core: IxleZaGrid, IxlezaCaption), on the SQL Server
-''' stand-in with the code lists of db/21_ciselniky.sql: the caption's search text and date range
+''' stand-in with the seeded code lists (db/90_seed.sql): the caption's search text and date range
 ''' change the SQL the list runs, and the grid's pager loads the next page.
 ''' </summary>
 <Collection("Windows")>
@@ -30,14 +30,14 @@ Public Class CoreUIListTests
             Caption.AddSearchColumn("Zkratka", "Val_1")
             Caption.AddSearchColumn("Název", "Val_2")
             Caption.AddDateColumn("Datum", "Datum")
-            Dim Qry As String = "SELECT ID, Val_1, Val_2, CASE WHEN ID = 2 THEN CONVERT(datetime, '2026-03-15') ELSE CONVERT(datetime, '2026-01-15') END AS Datum FROM a_Ciselnik WHERE CiselnikID = 20"
+            Dim Qry As String = "SELECT ID, Val_1, Val_2, CASE WHEN ID = 4 THEN CONVERT(datetime, '2026-03-15') ELSE CONVERT(datetime, '2026-01-15') END AS Datum FROM a_Ciselnik WHERE CiselnikID = 20 AND ID <= 10"
 
             Grid.LoadData(Caption.SQL_GetTextQry(Caption.SQL_GetDateQry(Qry)), False)
-            Assert.Equal({1, 2, 3}, IDs(Grid))
+            Assert.Equal({3, 4}, IDs(Grid))
 
             Caption.SearchText = "KILO"
             Grid.LoadData(Caption.SQL_GetTextQry(Caption.SQL_GetDateQry(Qry)), False)
-            Assert.Equal({2}, IDs(Grid))
+            Assert.Equal({4}, IDs(Grid))
 
             Caption.SearchText = ""
             Caption.DateFrom = New Date(2026, 3, 1)
@@ -45,7 +45,7 @@ Public Class CoreUIListTests
             Caption.DateFromChecked = True
             Caption.DateToChecked = True
             Grid.LoadData(Caption.SQL_GetTextQry(Caption.SQL_GetDateQry(Qry)), False)
-            Assert.Equal({2}, IDs(Grid))
+            Assert.Equal({4}, IDs(Grid))
         End Using
     End Sub
 
@@ -54,15 +54,15 @@ Public Class CoreUIListTests
         Dim Grid As New Core.IxleZaGrid
         Using f = Host(Grid)
             Grid.PagerEnabled = True
-            Grid.Pager = New Core.IxleZaGrid.PagingInfo With {.PageSize = 2, .ColumnSortOver = "ID"}
-            Grid.LoadData("SELECT ID, Val_1 FROM a_Ciselnik WHERE CiselnikID = 20", False)
-            Assert.Equal(3, Grid.Pager.Rows)
-            Assert.Equal(2, Grid.Pager.PageCount)
-            Assert.Equal({1, 2}, IDs(Grid))
+            Grid.Pager = New Core.IxleZaGrid.PagingInfo With {.PageSize = 4, .ColumnSortOver = "ID"}
+            Grid.LoadData("SELECT ID, Val_1 FROM a_Ciselnik WHERE ID <= 10", False)
+            Assert.Equal(10, Grid.Pager.Rows)
+            Assert.Equal(3, Grid.Pager.PageCount)
+            Assert.Equal({1, 2, 3, 4}, IDs(Grid))
 
             Grid.NextPage()
             Assert.Equal(2, Grid.Pager.CurrentPageIndex)
-            Assert.Equal({3}, IDs(Grid))
+            Assert.Equal({5, 6, 7, 8}, IDs(Grid))
         End Using
     End Sub
 
