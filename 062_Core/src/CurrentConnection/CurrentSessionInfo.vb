@@ -1,0 +1,26 @@
+Namespace CurrentConnection
+''' <summary>
+''' Stredisko a sklad, pod kterymi relace pracuje. -1 znamena nenastaveno.
+''' </summary>
+Public Class CurrentSessionInfo
+    Private iIDStredisko As Integer = -1
+    Private iIDSklad As Integer = -1
+
+    Public Sub New(ByVal IDStredisko As Integer, ByVal IDSklad As Integer)
+        iIDStredisko = IDStredisko
+        iIDSklad = IDSklad
+    End Sub
+
+    Public ReadOnly Property IDStredisko As Integer
+        Get
+            Return iIDStredisko
+        End Get
+    End Property
+
+    Public ReadOnly Property IDSklad As Integer
+        Get
+            Return iIDSklad
+        End Get
+    End Property
+End Class
+End Namespace

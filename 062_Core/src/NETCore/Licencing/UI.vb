@@ -1,0 +1,97 @@
+Namespace NETCore.Licencing
+''' <summary>
+''' Vyuziti licence: kolik relaci a kolik ruznych uzivatelu je prave prihlaseno (podle zaznamu
+''' prihlaseni v _Sysevents_Users, ktere zapisuje Users.User.SaveLogIn) a nejvyssi dosazene pocty.
+''' </summary>
+Public Class UI
+
+    ''' <summary>
+    ''' Aplikace, ze ktere je relace prihlasena (sloupec _Sysevents_Users.AppType).
+    ''' </summary>
+    Public Enum AppType
+        AP_IXLEZA = 1
+    End Enum
+
+    ''' <summary>
+    ''' Pocet prihlasenych relaci aplikace.
+    ''' </summary>
+    Public Shared Function GetTotalUserOnline(ByVal App As AppType) As Integer
+        Return CountOnline("SELECT count(*) FROM _Sysevents_Users WHERE AppType=@AppType", App, -1)
+    End Function
+
+    ''' <summary>
+    ''' Pocet ruznych uzivatelu prihlasenych do aplikace.
+    ''' </summary>
+    Public Shared Function GetUniqueUserOnline(ByVal App As AppType) As Integer
+        Return CountOnline("SELECT count(DISTINCT ID_Uzivatel) FROM _Sysevents_Users WHERE AppType=@AppType", App, -1)
+    End Function
+
+    ''' <summary>
+    ''' True, kdyz ma uzivatel v aplikaci aspon jednu prihlasenou relaci.
+    ''' </summary>
+    Public Shared Function IsUserLoggedIn(ByVal IDUser As Integer, ByVal App As AppType) As Boolean
+        Return CountOnline("SELECT count(*) FROM _Sysevents_Users WHERE AppType=@AppType AND ID_Uzivatel=@ID_Uzivatel", App, IDUser) > 0
+    End Function
+
+    Private Shared Function CountOnline(ByVal SQL As String, ByVal App As AppType, ByVal IDUser As Integer) As Integer
+        Dim cm As New SqlCommand(SQL, Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@AppType", CInt(App))
+            If IDUser <> -1 Then cm.Parameters.AddWithValue("@ID_Uzivatel", IDUser)
+            Return CInt(Val(cm.ExecuteScalar & ""))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Nejvyssi dosazeny pocet soucasne prihlasenych relaci (globalni nastaveni).
+    ''' </summary>
+    Public Shared Property UsedTotalCount As Integer
+        Get
+            Return ReadCount(SET_UsedTotalCount)
+        End Get
+        Set(ByVal value As Integer)
+            WriteCount(SET_UsedTotalCount, value)
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Nejvyssi dosazeny pocet soucasne prihlasenych ruznych uzivatelu (globalni nastaveni).
+    ''' </summary>
+    Public Shared Property UsedUniqueCount As Integer
+        Get
+            Return ReadCount(SET_UsedUniqueCount)
+        End Get
+        Set(ByVal value As Integer)
+            WriteCount(SET_UsedUniqueCount, value)
+        End Set
+    End Property
+
+    Private Const SET_UsedTotalCount As Integer = 1990500001
+    Private Const SET_UsedUniqueCount As Integer = 1990500002
+
+    Private Shared Function ReadCount(ByVal SetID As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING with (nolock) WHERE SET_ID=@SET_ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@SET_ID", SetID)
+            Return CInt(Val(cm.ExecuteScalar & ""))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Private Shared Sub WriteCount(ByVal SetID As Integer, ByVal Value As Integer)
+        Core.[Shared].Setting.Service.VerifySetID(SetID, "0")
+        Dim cm As New SqlCommand("UPDATE Z_SYSTEM_GLOBAL_SETTING SET SET_VALUE=@SET_VALUE WHERE SET_ID=@SET_ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@SET_VALUE", CStr(Value))
+            cm.Parameters.AddWithValue("@SET_ID", SetID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+End Class
+End Namespace

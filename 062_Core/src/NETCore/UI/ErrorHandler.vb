@@ -1,0 +1,16 @@
+Namespace NETCore.UI
+''' <summary>
+''' Zpracovani chyb pro vsechny casti. Vystupy (okno, logy) ridi Core.Shared.ErrorHandler (038);
+''' tato trida ho dedi a prijima navic typ rozhrani, ze ktereho chyba prisla.
+''' </summary>
+Public Class ErrorHandler
+    Inherits Core.[Shared].ErrorHandler
+
+    ''' <summary>
+    ''' Typ rozhrani neni pro vystup potreba; chyba jde stejnymi vystupy jako bez nej.
+    ''' </summary>
+    Public Overloads Shared Sub HandleErr(ByVal Ex As Exception, ByVal Method As System.Reflection.MethodBase, ByVal InterfaceType As Core.Login.Enums.InterfaceTypes)
+        Core.[Shared].ErrorHandler.HandleErr(Ex, Method)
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,81 @@
+Namespace NETCore.Users
+''' <summary>
+''' Uzivatel systemu: jeho stredisko a sklad a zaznam prihlaseni (relace) v _Sysevents_Users.
+''' </summary>
+Public Class User
+
+#Region "Stredisko a sklad"
+    ''' <summary>
+    ''' Stredisko uzivatele (UZIVATELE.set_ID_Stredisko); -1, kdyz neni nastaveno.
+    ''' </summary>
+    Public Shared Function IDStredisko(ByVal IDUser As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT isnull(set_ID_Stredisko,-1) FROM UZIVATELE with (nolock) WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDUser)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Sklad uzivatele: prvni sklad prirazeny jeho stredisku (PROVOZOVNY_Strediska_Sklady);
+    ''' -1, kdyz zadny neni.
+    ''' </summary>
+    Public Shared Function IDSklad(ByVal IDUser As Integer) As Integer
+        Dim Stredisko As Integer = IDStredisko(IDUser)
+        Dim cm As New SqlCommand("SELECT min(ID_Sklad) FROM PROVOZOVNY_Strediska_Sklady with (nolock) WHERE ID_Stredisko=@ID_Stredisko", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID_Stredisko", Stredisko)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+#End Region
+
+#Region "Prihlaseni"
+    ''' <summary>
+    ''' ID zaznamu prihlaseni teto relace v _Sysevents_Users; -1, dokud neni zapsan.
+    ''' </summary>
+    Private Shared iIDLogin As Integer = -1
+
+    ''' <summary>
+    ''' Zapise prihlaseni aktualniho uzivatele (CurrentConnection.mdCurrent.User) za tuto stanici
+    ''' do _Sysevents_Users. Z techto zaznamu se pocitaji prihlaseni uzivatele (Licencing.UI).
+    ''' </summary>
+    Public Shared Sub SaveLogIn()
+        If iIDLogin > 0 Then SaveLogOut()
+        Dim cm As New SqlCommand("INSERT INTO _Sysevents_Users (ID_Uzivatel, AppType, State, Datum, Stanice) VALUES (@ID_Uzivatel, @AppType, 1, getdate(), @Stanice); SELECT SCOPE_IDENTITY()", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID_Uzivatel", Core.CurrentConnection.mdCurrent.User.ID)
+            cm.Parameters.AddWithValue("@AppType", CInt(Licencing.UI.AppType.AP_IXLEZA))
+            cm.Parameters.AddWithValue("@Stanice", Environment.MachineName)
+            iIDLogin = CInt(cm.ExecuteScalar)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Smaze zaznam prihlaseni teto relace. Bez zapsaneho prihlaseni nedela nic.
+    ''' </summary>
+    Public Shared Sub SaveLogOut()
+        If iIDLogin <= 0 Then Exit Sub
+        Dim cm As New SqlCommand("DELETE FROM _Sysevents_Users WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", iIDLogin)
+            cm.ExecuteNonQuery()
+            iIDLogin = -1
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+#End Region
+
+End Class
+End Namespace
