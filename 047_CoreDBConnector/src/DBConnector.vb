@@ -38,7 +38,7 @@ Public Class DBConnector
         Public ADODBFiles As ADODB.Connection = Nothing
         Public Result As ConnectResult = ConnectResult._NoResult
         Public ActiveConnectFile As ConnectFile = Nothing
-        Public LangID As TSaver.Languages = TSaver.Languages.English
+        Public LangID As TSaver.Languages = TSaver.Languages.en
 
 
     End Class
@@ -72,7 +72,7 @@ Public Class DBConnector
 
             CR.Result = ConnectResult.ConnectedToServer
             CR.ActiveConnectFile = CF
-            CR.LangID = TSaver.Languages.English
+            CR.LangID = TSaver.Languages.en
             Return CR
 
         Catch ex As Exception

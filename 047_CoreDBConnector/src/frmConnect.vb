@@ -53,20 +53,20 @@ Friend Class frmConnect
         Dim loop2 As Integer
         Dim vli1 As Infragistics.Win.ValueListItem
         vli1 = New Infragistics.Win.ValueListItem
-        vli1.DataValue = TSaver.Languages.Czech
-        vli1.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.Czech.ToString, "Čeština")
+        vli1.DataValue = TSaver.Languages.cs
+        vli1.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.cs.ToString, "Čeština")
         vli1.Appearance.Image = My.Resources.cz
         cboJazyk.Items.Add(vli1)
         Dim vli As Infragistics.Win.ValueListItem
         Dim vli2 As Infragistics.Win.ValueListItem
         vli2 = New Infragistics.Win.ValueListItem
-        vli2.DataValue = TSaver.Languages.Polish
-        vli2.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.Polish.ToString, "Polština")
+        vli2.DataValue = TSaver.Languages.pl
+        vli2.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.pl.ToString, "Polština")
         vli2.Appearance.Image = My.Resources.pl
         cboJazyk.Items.Add(vli2)
         vli = New Infragistics.Win.ValueListItem
-        vli.DataValue = TSaver.Languages.English
-        vli.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.English.ToString, "Angličtina")
+        vli.DataValue = TSaver.Languages.en
+        vli.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.en.ToString, "Angličtina")
         vli.Appearance.Image = My.Resources.gb
         cboJazyk.Items.Add(vli)
         loop2 = 0

@@ -93,16 +93,16 @@ Public Class IxlezaAppFramework
 
 
         'nastavime zakladni a aktivni jazyk
-        Ixleza.Controls.TSaver.BasicLanguage = Ixleza.Controls.TSaver.Languages.English
+        Ixleza.Controls.TSaver.BasicLanguage = Ixleza.Controls.TSaver.Languages.en
 
         ' The language from the registry is used only until the connection succeeds. After that,
         ' conResp.LangID replaces it. English is the default when the key is missing.
-        Ixleza.Controls.TSaver.ActiveLanguage = CInt(GetSetting("SYNAPTIC_CLIENT", "START_RUN_SCRIPT", "LANGUAGE", Ixleza.Controls.TSaver.Languages.English))
+        Ixleza.Controls.TSaver.ActiveLanguage = CInt(GetSetting("SYNAPTIC_CLIENT", "START_RUN_SCRIPT", "LANGUAGE", Ixleza.Controls.TSaver.Languages.en))
         CurrentConnection.mdCurrent.AppStyle = "nextisgrid.isl"
-        Dim conResp As Core.DBConnector.DBConnector.ConnectResponse = Core.DBConnector.DBConnector.ConnectToServer(Ixleza.Controls.TSaver.Languages.English, My.Resources.seven)
-        ' Any result other than ARIS_SUCCES ends the process with End. No form events or logout
+        Dim conResp As Core.DBConnector.DBConnector.ConnectResponse = Core.DBConnector.DBConnector.ConnectToServer(Ixleza.Controls.TSaver.Languages.en, My.Resources.seven)
+        ' Any result other than ConnectedToServer ends the process with End. No form events or logout
         ' run.
-        If conResp.Result <> Core.DBConnector.DBConnector.ConnectResult.ARIS_SUCCES Then
+        If conResp.Result <> Core.DBConnector.DBConnector.ConnectResult.ConnectedToServer Then
             End
         Else
 
@@ -141,14 +141,14 @@ Public Class IxlezaAppFramework
 
 #Region "Login"
     ''' <summary>
-    ''' Used at start-up and again after each log-off. Any response other than ACCESS_GRANTED ends
+    ''' Used at start-up and again after each log-off. Any response other than UserLogedIn ends
     ''' the process, so the user is always set past this Select.
     ''' </summary>
     Private Sub LogIn()
-        Dim LoginResp As Core.Login.Login.LoginReponse = Core.Login.Login.LogInIxleza(CurrentConnection.mdCurrent.ConnectFile)
+        Dim LoginResp As Core.Login.Login.LoginReponse = Core.Login.Login.LogInIxleza(CurrentConnection.mdCurrent.ConnectFile, Ixleza.Controls.TSaver.ActiveLanguage)
 
         Select Case LoginResp.Response
-            Case Core.Login.Enums.LoginResponseTypes.ACCESS_GRANTED
+            Case Core.Login.Enums.LoginResponseTypes.UserLogedIn
                 CurrentConnection.mdCurrent.User = LoginResp.User
             Case Else
                 End
@@ -219,9 +219,9 @@ Public Class IxlezaAppFramework
 
         'CEED_CHANGE
         Select Case LoginResp.User.InterfaceType
-            ' INTERFACE_CEED gets MainFormV9. Every other interface type gets MainForm. Both are
+            ' StandardV9 gets MainFormV9. Every other interface type gets MainForm. Both are
             ' used only through IMainForm.
-            Case Core.Login.Enums.InterfaceTypes.INTERFACE_CEED
+            Case Core.Login.Enums.InterfaceTypes.StandardV9
                 Me.MainForm = New MainFormV9
             Case Else
                 Me.MainForm = New MainForm
