@@ -49,10 +49,10 @@ Public Class UI
     ''' </summary>
     Public Shared Property UsedTotalCount As Integer
         Get
-            Return ReadCount(SET_UsedTotalCount)
+            Return ReadCount(SETID_UsedTotalCount)
         End Get
         Set(ByVal value As Integer)
-            WriteCount(SET_UsedTotalCount, value)
+            WriteCount(SETID_UsedTotalCount, value)
         End Set
     End Property
 
@@ -61,15 +61,15 @@ Public Class UI
     ''' </summary>
     Public Shared Property UsedUniqueCount As Integer
         Get
-            Return ReadCount(SET_UsedUniqueCount)
+            Return ReadCount(SETID_UsedUniqueCount)
         End Get
         Set(ByVal value As Integer)
-            WriteCount(SET_UsedUniqueCount, value)
+            WriteCount(SETID_UsedUniqueCount, value)
         End Set
     End Property
 
-    Private Const SET_UsedTotalCount As Integer = 1990500001
-    Private Const SET_UsedUniqueCount As Integer = 1990500002
+    Private Const SETID_UsedTotalCount As Integer = 1990500001
+    Private Const SETID_UsedUniqueCount As Integer = 1990500002
 
     Private Shared Function ReadCount(ByVal SetID As Integer) As Integer
         Dim cm As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING with (nolock) WHERE SET_ID=@SET_ID", Database.Connection)
