@@ -38,24 +38,13 @@ Public Class Licence
     End Sub
 
     ''' <summary>
-    ''' Nacte licenci vydanou dodavatelem. Licencni soubor je v adresari aplikace
-    ''' (LicenceFileName); jeho overeni patri dodavateli. Kdyz soubor chybi nebo ho nelze overit,
-    ''' vrati licenci s LicenceLoaded = False.
+    ''' Nacte licenci vydanou dodavatelem. Licenci vydava a overuje jen dodavatel; zde zadna
+    ''' vydana neni (zadny klic, soubor ani zaznam), proto vraci licenci s LicenceLoaded = False
+    ''' a aplikace se podle ni nespusti.
     ''' </summary>
     Public Shared Function LoadLicence() As Licence
-        Dim L As New Licence
-        Try
-            Dim FileName As String = IO.Path.Combine(My.Application.Info.DirectoryPath, LicenceFileName)
-            If Not IO.File.Exists(FileName) Then Return L
-            ' Overovaci klic dodavatele tu neni, takze zadny obsah souboru nelze prijmout.
-            L.iLicenceLoaded = False
-        Catch
-            L.iLicenceLoaded = False
-        End Try
-        Return L
+        Return New Licence
     End Function
-
-    Public Const LicenceFileName As String = "ixleza.lic"
 
     Public ReadOnly Property LicenceLoaded As Boolean
         Get
