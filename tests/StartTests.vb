@@ -148,7 +148,9 @@ Public Class StartTests
                     Dlg.Controls.Find("txtJmeno", True)(0).Text = Name
                     Dlg.Controls.Find("txtHeslo", True)(0).Text = Password
                     Step_ = 1
-                    Dlg.DialogResult = DialogResult.OK
+                    ' Posted, so that a refusal's message box runs after this tick and the timer
+                    ' can close it.
+                    Dlg.BeginInvoke(New MethodInvoker(Sub() Dlg.DialogResult = DialogResult.OK))
                 Case 1
                     ' Only a refusal gets here: its message box is open over the dialog.
                     If Other Is Nothing Then Return
