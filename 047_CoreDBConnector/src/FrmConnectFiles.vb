@@ -113,7 +113,7 @@ Public Class FrmConnectFiles
             If FrmEditScript.ShowDialog() = Windows.Forms.DialogResult.OK Then Nacist()
             Set_Tlacitka()
         Catch ex As Exception
-            UI.MsgboxTranslated(ex.ToString, MsgBoxStyle.Exclamation, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, "")
+            Ixleza.Controls.UI.MsgboxTranslated(ex.ToString, MsgBoxStyle.Exclamation, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, "")
         End Try
     End Sub
     Private Sub Edit()
@@ -130,7 +130,7 @@ Public Class FrmConnectFiles
             If FrmEditScript.ShowDialog() = Windows.Forms.DialogResult.OK Then Nacist()
             Set_Tlacitka()
         Catch ex As Exception
-            UI.MsgboxTranslated(ex.ToString, MsgBoxStyle.Exclamation, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, "")
+            Ixleza.Controls.UI.MsgboxTranslated(ex.ToString, MsgBoxStyle.Exclamation, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, "")
         End Try
     End Sub
 
@@ -138,7 +138,7 @@ Public Class FrmConnectFiles
     Private Sub Delete()
         Try
             If LstFiles.SelectedItems.Count = 0 Then Exit Sub
-            Dim Odpoved As MsgBoxResult = UI.MsgboxTranslated(TSaver.TranslateObject(Me.Name.ToString, "DeleteSkript", "Opravdu odstranit vybraný skript?"), MsgBoxStyle.YesNo, Nothing, "")
+            Dim Odpoved As MsgBoxResult = Ixleza.Controls.UI.MsgboxTranslated(TSaver.TranslateObject(Me.Name.ToString, "DeleteSkript", "Opravdu odstranit vybraný skript?"), MsgBoxStyle.YesNo, Nothing, "")
             If Odpoved <> Microsoft.VisualBasic.MsgBoxResult.Yes Then Exit Sub
             Dim Vybrany_SKript As String
             Vybrany_SKript = CType(LstFiles.SelectedItems(0).Tag, String)
@@ -148,7 +148,7 @@ Public Class FrmConnectFiles
             Nacist()
             Set_Tlacitka()
         Catch ex As Exception
-            UI.MsgboxTranslated(ex.ToString, MsgBoxStyle.Exclamation, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, "")
+            Ixleza.Controls.UI.MsgboxTranslated(ex.ToString, MsgBoxStyle.Exclamation, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, "")
         End Try
     End Sub
 

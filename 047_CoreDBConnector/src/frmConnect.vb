@@ -44,7 +44,7 @@ Friend Class frmConnect
             ' folder changes, a file with the same name in the new folder is selected.
             CboPripojeni.Text = GetSetting(My.Application.Info.ProductName.ToString, "START_RUN_SCRIPT", "DEFAULT", "")
         Catch
-            UI.MsgboxTranslated(Err.Description, MsgBoxStyle.Exclamation, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.Exclamation, Nothing, "")
         End Try
     End Sub
 
@@ -104,11 +104,11 @@ Friend Class frmConnect
         UP1.Value = 0
         Me.Refresh()
         Try
-            Dim cIniFile As ConnectFile
+            Dim cIniFile As DBConnector.ConnectFile
             Dim cConStrADODB As String
             Dim cADODBServer As New ADODB.Connection
 
-            cIniFile = New ConnectFile
+            cIniFile = New DBConnector.ConnectFile
 
             'nacteni parametru
             LblInfo.Text = "1. " & TSaver.TranslateObject(Me.Name.ToString, "Progress1", "Příprava připojení")
@@ -116,7 +116,7 @@ Friend Class frmConnect
             Me.Refresh()
             ' DataValue holds the full path of the profile. With no item selected, SelectedItem is
             ' Nothing, the call throws, and the test returns False.
-            cIniFile = GetConnectFile(CStr(CboPripojeni.SelectedItem.DataValue))
+            cIniFile = DBConnector.GetConnectFile(CStr(CboPripojeni.SelectedItem.DataValue))
             'Kontrola, zda lze navazat spojeni s databazovym serverem
             LblInfo.Text = "2. " & TSaver.TranslateObject(Me.Name.ToString, "Progress2", "Příprava připojení (ADODB)")
             UP1.Value = 2
