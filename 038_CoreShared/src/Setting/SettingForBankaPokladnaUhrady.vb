@@ -131,7 +131,7 @@ Public Class SettingForBankaPokladnaUhrady
                     Ucet.Ucet_Kompletni = Trim(dr.Item("ADR_BankUcet") & "")
                     Ucet.SystemoveCisloUctu = Trim(dr.Item("ADR_BankUcet") & "")
                     Ucet.CisloUctuProTisk = Ucet.Ucet_Kompletni
-                    Ucet.ID_Mena = Currency.g.ID
+                    Ucet.ID_Mena = Currency.MainCurrency.ID
                     Ucet.Mena = ""
                     Ucet.JeHlavni = True
                     Ucet.JePlatny = True
