@@ -82,7 +82,7 @@ Public Class UI
     End Function
 
     Private Shared Sub WriteCount(ByVal SetID As Integer, ByVal Value As Integer)
-        Core.[Shared].Setting.Service.VerifySetID(SetID, "0")
+        Core.[Shared].Service.VerifySetID(SetID, "0")
         Dim cm As New SqlCommand("UPDATE Z_SYSTEM_GLOBAL_SETTING SET SET_VALUE=@SET_VALUE WHERE SET_ID=@SET_ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@SET_VALUE", CStr(Value))
