@@ -83,13 +83,13 @@ Public Class StartTests
 
     <Fact>
     Public Sub SaveLogInAndLogOutRecordTheSession()
-        Dim Resp = LogIn(SeededUser, SeededPassword)
-        Core.CurrentConnection.mdCurrent.User = Resp.User
+        ' The seeded user as the login dialog sets it.
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(SeededUserID, SeededUserID, -1, "Admin", "", True, SeededPassword, 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Dim App = Core.NETCore.Licencing.UI.AppType.AP_IXLEZA
         Dim Before As Integer = Core.NETCore.Licencing.UI.GetTotalUserOnline(App)
 
         Core.NETCore.Users.User.SaveLogIn()
-        Assert.True(Core.NETCore.Licencing.UI.IsUserLoggedIn(Resp.User.ID, App))
+        Assert.True(Core.NETCore.Licencing.UI.IsUserLoggedIn(SeededUserID, App))
         Assert.Equal(Before + 1, Core.NETCore.Licencing.UI.GetTotalUserOnline(App))
 
         Core.NETCore.Users.User.SaveLogOut()

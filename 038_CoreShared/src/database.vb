@@ -68,9 +68,9 @@ Public Class Database
 
                 If FullConnectionString.Length > 0 Then Return FullConnectionString
 
-                ' Asynchronous Processing=true is what lets the Begin* asynchronous command
-                ' methods run on these connections.
-                ConnectionString = "server=" & DatabaseServer & ";Database=" & DatabaseName & ";User ID=" & DatabaseUser & ";password=" & DatabasePwd & ";Asynchronous Processing=true"
+                ' The Begin* asynchronous command methods need no keyword here (.NET 4.5 on), and
+                ' Mono's SqlClient refuses the keyword Asynchronous Processing.
+                ConnectionString = "server=" & DatabaseServer & ";Database=" & DatabaseName & ";User ID=" & DatabaseUser & ";password=" & DatabasePwd
                 ConnectionString = ConnectionString & IIf(Pooling, ";Pooling=true;Min Pool Size=" & DatabasePoolMinSize & ";Max Pool Size=" & DatabasePoolMaxSize & "" _
                                     , ";Pooling=false")
 
