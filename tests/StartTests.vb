@@ -96,10 +96,19 @@ Public Class StartTests
         Assert.Equal(Before, Core.NETCore.Licencing.UI.GetTotalUserOnline(App))
     End Sub
 
+    <Fact>
+    Public Sub SessionTakesTheUsersCentreAndWarehouse()
+        Dim Session As New Core.CurrentConnection.CurrentSessionInfo(Core.NETCore.Users.User.IDStredisko(SeededUserID), Core.NETCore.Users.User.IDSklad(SeededUserID))
+        Assert.Equal(SeededCentreID, Session.IDStredisko)
+        Assert.Equal(SeededWarehouseID, Session.IDSklad)
+    End Sub
+
 #Region "Login dialog"
     Const SeededUser As String = "admin"
     Const SeededPassword As String = "admin"
     Const SeededUserID As Integer = 1
+    Const SeededCentreID As Integer = 1
+    Const SeededWarehouseID As Integer = 1
 
     Private Function LogIn(Name As String, Password As String) As Core.Login.Login.LoginReponse
         Return New DialogDriver(Name, Password).Run()
