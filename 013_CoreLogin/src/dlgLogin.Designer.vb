@@ -233,7 +233,7 @@ Partial Class dlgLogin
         Me.IFormMainBar1.BackgroundImage = CType(resources.GetObject("IFormMainBar1.BackgroundImage"), System.Drawing.Image)
         Me.IFormMainBar1.DateFrom = New Date(2015, 10, 20, 0, 0, 0, 0)
         Me.IFormMainBar1.DateTo = New Date(2015, 10, 20, 0, 0, 0, 0)
-        Me.IFormMainBar1.DefaultSearchOptions = Ixleza.Controls.SearchOptions.ZacinajiciSlovoSearch
+        Me.IFormMainBar1.DefaultSearchOptions = Ixleza.Controls.SearchOptions.StartWith
         Me.IFormMainBar1.Description = ""
         Me.IFormMainBar1.Dock = System.Windows.Forms.DockStyle.Top
         Me.IFormMainBar1.FilterDateFrom = True
@@ -246,7 +246,7 @@ Partial Class dlgLogin
         Me.IFormMainBar1.Padding = New System.Windows.Forms.Padding(10, 10, 0, 10)
         Me.IFormMainBar1.SearchText = ""
         Me.IFormMainBar1.Size = New System.Drawing.Size(480, 35)
-        Me.IFormMainBar1.StartDateRange = Ixleza.Controls.IFormMainBar.StartDateRanges.Today
+        Me.IFormMainBar1.StartDateRange = Ixleza.Controls.IFormMainBar.StartDateRanges.LastDay
         Me.IFormMainBar1.TabIndex = 365
         Me.IFormMainBar1.Text = "Přihlášení uživatele"
         Me.IFormMainBar1.ViewDateSelector = False
