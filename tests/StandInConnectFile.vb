@@ -5,13 +5,14 @@ Imports System.Xml
 ''' saves), encrypted by 047's own CryptoGraphy, pointing at the SQL Server stand-in on
 ''' 127.0.0.1.
 ''' </summary>
-Public Module StandInConnectFile
-    Public Const Server As String = "127.0.0.1"
+Public Class StandInConnectFile
+    ''' <summary>127.0.0.1, on the stand-in's port when start.sh was given another (IXLEZA_SQL_PORT).</summary>
+    Public Shared ReadOnly Server As String = "127.0.0.1" & If(String.IsNullOrEmpty(Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT")), "", "," & Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT"))
     Public Const Database As String = "IxleZa"
     Public Const Login As String = "sa"
     Public Const Password As String = "ixleza"
 
-    Public Sub Write(FileName As String)
+    Public Shared Sub Write(FileName As String)
         Dim Doc As New XmlDocument
         Doc.AppendChild(Doc.CreateXmlDeclaration("1.0", Nothing, Nothing))
         Dim Root As XmlElement = Doc.CreateElement("Ixleza7")
@@ -28,4 +29,4 @@ Public Module StandInConnectFile
         Next
         Core.DBConnector.CryptoGraphy.EncryptXMLSetting(Doc.InnerXml, FileName)
     End Sub
-End Module
+End Class

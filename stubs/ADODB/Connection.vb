@@ -23,6 +23,13 @@ Public Class Connection
         iSql.Open()
     End Sub
 
+    ''' <summary>adStateOpen (1) while the connection is open, adStateClosed (0) otherwise.</summary>
+    Public ReadOnly Property State As ObjectStateEnum
+        Get
+            Return If(iSql IsNot Nothing AndAlso iSql.State = ConnectionState.Open, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
+        End Get
+    End Property
+
     Public Sub Close()
         If iSql IsNot Nothing Then
             iSql.Dispose()

@@ -22,3 +22,8 @@ End Enum
 Public Enum DataTypeEnum
     adVarWChar = 202
 End Enum
+
+Public Enum ObjectStateEnum
+    adStateClosed = 0
+    adStateOpen = 1
+End Enum

@@ -62,12 +62,12 @@ Public Module mdCurrent
         If iConnectFile Is Nothing Then Exit Sub
         With iConnectFile
             If iADO Is Nothing Then iADO = New ADODB.Connection
-            If CInt(iADO.State) = 0 Then
+            If iADO.State = ADODB.ObjectStateEnum.adStateClosed Then
                 iADO.ConnectionTimeout = .DBConTimeout
                 iADO.Open(ADODBConnectionString(.DBServerName, .DBDatabaseName), .DBUserName, .DBUserPwd)
             End If
             If iADOFiles Is Nothing Then iADOFiles = New ADODB.Connection
-            If CInt(iADOFiles.State) = 0 Then
+            If iADOFiles.State = ADODB.ObjectStateEnum.adStateClosed Then
                 iADOFiles.ConnectionTimeout = .DBFilesConTimeout
                 iADOFiles.Open(ADODBConnectionString(.DBFilesServerName, .DBFilesDatabaseName), .DBFilesUserName, .DBFilesUserPwd)
             End If
