@@ -349,6 +349,22 @@ Public Class IFormMainBar
     Private WithEvents DateEditorTo As IDateTimeEditor
     Private WithEvents DateEditorOptions As IFormMainBarSearchButtonSegment
     Private WithEvents DropDownGrid As IFormButtonDropdown
+    ''' <summary>
+    ''' Builds the search box, date editors, their buttons and the menus that CreateControls lays out.
+    ''' </summary>
+    Public Sub New()
+        Me.ITools = New IToolbar
+        Me.EditorsBox = New Panel
+        Me.EditorsBoxPanel = New IFormMainBarPanel
+        Me.SearchButton = New IFormMainBarSearchButton
+        Me.SearchBox = New ITextEditor
+        Me.SearchBoxOptions = New IFormButtonDropdownMini
+        Me.DateEditorFrom = New IDateTimeEditor
+        Me.DateEditorTo = New IDateTimeEditor
+        Me.DateEditorOptions = New IFormMainBarSearchButtonSegment
+        Me.DropDownGrid = New IFormButtonDropdown
+        CreateControls()
+    End Sub
     Private Sub CreateControls()
         With Me.EditorsBox
             .Dock = DockStyle.Right

@@ -77,6 +77,12 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' <summary>Text box with the editors' common members; Value is the text.</summary>
     Public Class UltraTextEditor
         Inherits TextBox
+        Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
         Public Property BackColorInternal As Color
             Get
@@ -332,6 +338,12 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' <summary>Combo box of value-list items; Value is the selected item's DataValue.</summary>
     Public Class UltraComboEditor
         Inherits ComboBox
+        Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
         Public Property BackColorInternal As Color
             Get
@@ -533,6 +545,12 @@ Namespace Infragistics.Win.UltraWinEditors
 
     Public Class UltraCheckEditor
         Inherits CheckBox
+        Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
         Public Property BackColorInternal As Color
             Get

@@ -238,6 +238,12 @@ Namespace Infragistics.Win.Misc
 
     Public Class UltraGroupBox
         Inherits GroupBox
+        Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
         Public Property BackColorInternal As Color
             Get

@@ -767,6 +767,12 @@ Namespace Infragistics.Win.AppStyling.Runtime
     ''' <summary>Application styling of Windows Forms controls: the settings are kept, no style library is applied.</summary>
     Public Class InboxControlStyler
         Inherits Component
+        Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly _settings As New Dictionary(Of Control, InboxControlStyleSettings)
         Public Sub New()
         End Sub
