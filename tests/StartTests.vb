@@ -24,8 +24,8 @@ Public Class StartFixture
         With Response.ActiveConnectFile
             Core.[Shared].Database.InitDatabase(.DBServerName, .DBDatabaseName, .DBUserName, .DBUserPwd, "", .Pooling, .PoolMinSize, .PoolMaxSize)
         End With
-        ' Errors go to the console, not to a message box that nobody closes.
         Core.Config.Configuration.LoadConfiguration()
+        ' No error message box: nobody would close it.
         Core.[Shared].ErrorHandler.InitHandler(False, False, False)
     End Sub
 End Class
