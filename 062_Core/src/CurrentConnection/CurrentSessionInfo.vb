@@ -22,5 +22,25 @@ Public Class CurrentSessionInfo
             Return iIDSklad
         End Get
     End Property
+
+    ''' <summary>
+    ''' Prihlaseny uzivatel relace; -1 pred prihlasenim.
+    ''' </summary>
+    Public ReadOnly Property IDUser As Integer
+        Get
+            If mdCurrent.User Is Nothing Then Return -1
+            Return mdCurrent.User.ID
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Zamestnanec relace: uzivatele a zamestnanci jsou tytez zaznamy (UZIVATELE), takze je to
+    ''' prihlaseny uzivatel.
+    ''' </summary>
+    Public ReadOnly Property IDZamestnanec As Integer
+        Get
+            Return IDUser
+        End Get
+    End Property
 End Class
 End Namespace

@@ -110,6 +110,16 @@ Public Module mdCurrent
     Public Property IDProvozovna As Integer = -1
 
     ''' <summary>
+    ''' Partner (zakaznik), se kterym uzivatel prave pracuje; -1 = zadny.
+    ''' </summary>
+    Public Property IDPartner As Integer = -1
+
+    ''' <summary>
+    ''' Prijemce (dodaci adresa) partnera IDPartner; -1 = zadny.
+    ''' </summary>
+    Public Property IDPrijemce As Integer = -1
+
+    ''' <summary>
     ''' Soubor vizualniho stylu aplikace.
     ''' </summary>
     Public Property AppStyle As String = ""
