@@ -44,7 +44,7 @@ Friend Class frmConnect
             ' folder changes, a file with the same name in the new folder is selected.
             CboPripojeni.Text = GetSetting(My.Application.Info.ProductName.ToString, "START_RUN_SCRIPT", "DEFAULT", "")
         Catch
-            UI.MsgboxTranslated(Err.Description, MsgBoxStyle.Exclamation, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.Exclamation, Nothing, "")
         End Try
     End Sub
 
@@ -53,20 +53,20 @@ Friend Class frmConnect
         Dim loop2 As Integer
         Dim vli1 As Infragistics.Win.ValueListItem
         vli1 = New Infragistics.Win.ValueListItem
-        vli1.DataValue = TSaver.Languages.Czech
-        vli1.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.Czech.ToString, "Čeština")
+        vli1.DataValue = TSaver.Languages.cs
+        vli1.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.cs.ToString, "Čeština")
         vli1.Appearance.Image = My.Resources.cz
         cboJazyk.Items.Add(vli1)
         Dim vli As Infragistics.Win.ValueListItem
         Dim vli2 As Infragistics.Win.ValueListItem
         vli2 = New Infragistics.Win.ValueListItem
-        vli2.DataValue = TSaver.Languages.Polish
-        vli2.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.Polish.ToString, "Polština")
+        vli2.DataValue = TSaver.Languages.pl
+        vli2.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.pl.ToString, "Polština")
         vli2.Appearance.Image = My.Resources.pl
         cboJazyk.Items.Add(vli2)
         vli = New Infragistics.Win.ValueListItem
-        vli.DataValue = TSaver.Languages.English
-        vli.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.English.ToString, "Angličtina")
+        vli.DataValue = TSaver.Languages.en
+        vli.DisplayText = TSaver.TranslateObject(Me.Name.ToString, "LangName_" & TSaver.Languages.en.ToString, "Angličtina")
         vli.Appearance.Image = My.Resources.gb
         cboJazyk.Items.Add(vli)
         loop2 = 0
@@ -104,11 +104,11 @@ Friend Class frmConnect
         UP1.Value = 0
         Me.Refresh()
         Try
-            Dim cIniFile As ConnectFile
+            Dim cIniFile As DBConnector.ConnectFile
             Dim cConStrADODB As String
             Dim cADODBServer As New ADODB.Connection
 
-            cIniFile = New ConnectFile
+            cIniFile = New DBConnector.ConnectFile
 
             'nacteni parametru
             LblInfo.Text = "1. " & TSaver.TranslateObject(Me.Name.ToString, "Progress1", "Příprava připojení")
@@ -116,7 +116,7 @@ Friend Class frmConnect
             Me.Refresh()
             ' DataValue holds the full path of the profile. With no item selected, SelectedItem is
             ' Nothing, the call throws, and the test returns False.
-            cIniFile = GetConnectFile(CStr(CboPripojeni.SelectedItem.DataValue))
+            cIniFile = DBConnector.GetConnectFile(CStr(CboPripojeni.SelectedItem.DataValue))
             'Kontrola, zda lze navazat spojeni s databazovym serverem
             LblInfo.Text = "2. " & TSaver.TranslateObject(Me.Name.ToString, "Progress2", "Příprava připojení (ADODB)")
             UP1.Value = 2

@@ -1,0 +1,70 @@
+Namespace NETCore.Licencing
+''' <summary>
+''' Licence, kterou vydava dodavatel informacniho systemu. Dokud neni nactena (LicenceLoaded),
+''' aplikace se nespusti.
+''' </summary>
+Public Class Licence
+
+    ''' <summary>
+    ''' Omezeni poctu soucasne pracujicich uzivatelu, ktere licence udava.
+    ''' </summary>
+    Public Class UserLimitations
+        Private iUseUserCountRestriction As Boolean = False
+        Private iTotalUserCount As Integer = 0
+        Private iUniqueUserCount As Integer = 0
+
+        Public ReadOnly Property UseUserCountRestriction As Boolean
+            Get
+                Return iUseUserCountRestriction
+            End Get
+        End Property
+        Public ReadOnly Property TotalUserCount As Integer
+            Get
+                Return iTotalUserCount
+            End Get
+        End Property
+        Public ReadOnly Property UniqueUserCount As Integer
+            Get
+                Return iUniqueUserCount
+            End Get
+        End Property
+    End Class
+
+    Private iLicenceLoaded As Boolean = False
+    Private iUserLimitation As New UserLimitations
+    Private iSupportIDs As New List(Of Integer)
+
+    Private Sub New()
+    End Sub
+
+    ''' <summary>
+    ''' Nacte licenci vydanou dodavatelem. Licenci vydava a overuje jen dodavatel; zde zadna
+    ''' vydana neni (zadny klic, soubor ani zaznam), proto vraci licenci s LicenceLoaded = False
+    ''' a aplikace se podle ni nespusti.
+    ''' </summary>
+    Public Shared Function LoadLicence() As Licence
+        Return New Licence
+    End Function
+
+    Public ReadOnly Property LicenceLoaded As Boolean
+        Get
+            Return iLicenceLoaded
+        End Get
+    End Property
+
+    Public ReadOnly Property UserLimitation As UserLimitations
+        Get
+            Return iUserLimitation
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True, kdyz licence uvadi uzivatele jako podporu dodavatele (na ty se omezeni poctu
+    ''' uzivatelu nevztahuje).
+    ''' </summary>
+    Public Function VerifySupportIDExist(ByVal IDUser As Integer) As Boolean
+        Return iSupportIDs.Contains(IDUser)
+    End Function
+
+End Class
+End Namespace
