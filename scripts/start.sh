@@ -5,6 +5,8 @@ cd "$(dirname "$0")/.."
 bash scripts/setup.sh
 export MONO_IOMAP=all
 [ -f stubs/SqlServer/start.sh ] && bash stubs/SqlServer/start.sh
+# The connect file (047's format) that points at the stand-in; 047 lists the *.ns files in the program's folder.
+[ -f bin/IxleZa.ns ] || cp db/IxleZa.ns bin/
 if [ ! -f bin/IxleZa.7.Client.exe ]; then
   echo "020_IxleZa7Client is not in the build yet."
   exit 0
