@@ -4,7 +4,12 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 bash scripts/setup.sh
 export MONO_IOMAP=all
-[ -f stubs/SqlServer/start.sh ] && bash stubs/SqlServer/start.sh
+# The tests get a database stand-in of their own, on its own ports, loaded afresh from db/.
+export IXLEZA_SQL_PORT=14330 IXLEZA_PG_PORT=54330 IXLEZA_PG_DATA=/var/tmp/ixleza-test-pg
+bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true
+rm -rf "$IXLEZA_PG_DATA"
+bash stubs/SqlServer/start.sh
+trap 'bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true' EXIT
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 set +e
 xvfb-run -a mono "$runner" bin/IxleZa.Tests.dll -noshadow -parallel none | tee /tmp/ixleza-tests.log
