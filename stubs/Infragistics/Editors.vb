@@ -640,6 +640,21 @@ Namespace Infragistics.Win.UltraWinEditors
         End Property
     End Class
 
+    ''' <summary>A combo of the installed font family names.</summary>
+    Public Class UltraFontNameEditor
+        Inherits ComboBox
+        Implements System.ComponentModel.ISupportInitialize
+        Public Sub New()
+            For Each f In FontFamily.Families
+                Items.Add(f.Name)
+            Next
+        End Sub
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
+
 End Namespace
 
 Namespace Infragistics.Win.UltraWinMaskedEdit

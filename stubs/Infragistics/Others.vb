@@ -191,7 +191,12 @@ Namespace Infragistics.Win.UltraWinTree
                 Return TreeView IsNot Nothing AndAlso TreeView.SelectedNode Is Me
             End Get
             Set(value As Boolean)
-                If value AndAlso TreeView IsNot Nothing Then TreeView.SelectedNode = Me
+                If TreeView Is Nothing Then Return
+                If value Then
+                    TreeView.SelectedNode = Me
+                ElseIf TreeView.SelectedNode Is Me Then
+                    TreeView.SelectedNode = Nothing
+                End If
             End Set
         End Property
         Public Property Expanded As Boolean
@@ -227,6 +232,11 @@ Namespace Infragistics.Win.UltraWinTree
         End Property
         Public Sub BringIntoView()
             EnsureVisible()
+        End Sub
+        ''' <summary>Edits the node's text in place; the tree allows it for this edit.</summary>
+        Public Shadows Sub BeginEdit()
+            If TreeView IsNot Nothing Then TreeView.LabelEdit = True
+            MyBase.BeginEdit()
         End Sub
         Public Shadows Sub ExpandAll(Optional type As Object = Nothing)
             MyBase.ExpandAll()
@@ -377,9 +387,56 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property Column As UltraTreeNodeColumn
     End Class
 
+    Public Class NodeEventArgs : Inherits EventArgs
+        Public Sub New(node As UltraTreeNode)
+            TreeNode = node
+        End Sub
+        Public ReadOnly Property TreeNode As UltraTreeNode
+    End Class
+    Public Class CancelableNodeEventArgs : Inherits CancelEventArgs
+        Public Sub New(node As UltraTreeNode)
+            TreeNode = node
+        End Sub
+        Public ReadOnly Property TreeNode As UltraTreeNode
+    End Class
+    Public Class SelectEventArgs : Inherits EventArgs
+        Public Sub New(sel As List(Of UltraTreeNode))
+            NewSelections = sel
+        End Sub
+        Public ReadOnly Property NewSelections As List(Of UltraTreeNode)
+    End Class
+
     Public Class UltraTree
         Inherits TreeView
         Public Event AfterSelect2 As EventHandler
+        Public Shadows Event AfterSelect As EventHandler(Of SelectEventArgs)
+        Public Shadows Event BeforeExpand As EventHandler(Of CancelableNodeEventArgs)
+        Public Shadows Event AfterLabelEdit As EventHandler(Of NodeEventArgs)
+        ''' <summary>The selected node, or none.</summary>
+        Public ReadOnly Property SelectedNodes As List(Of UltraTreeNode)
+            Get
+                Dim l As New List(Of UltraTreeNode)
+                If TypeOf SelectedNode Is UltraTreeNode Then l.Add(SelectedNode)
+                Return l
+            End Get
+        End Property
+        Protected Overrides Sub OnAfterSelect(e As TreeViewEventArgs)
+            MyBase.OnAfterSelect(e)
+            RaiseEvent AfterSelect(Me, New SelectEventArgs(SelectedNodes))
+        End Sub
+        Protected Overrides Sub OnBeforeExpand(e As TreeViewCancelEventArgs)
+            MyBase.OnBeforeExpand(e)
+            Dim a As New CancelableNodeEventArgs(TryCast(e.Node, UltraTreeNode))
+            RaiseEvent BeforeExpand(Me, a)
+            e.Cancel = e.Cancel OrElse a.Cancel
+        End Sub
+        ''' <summary>The node holds the new text when AfterLabelEdit is raised.</summary>
+        Protected Overrides Sub OnAfterLabelEdit(e As NodeLabelEditEventArgs)
+            MyBase.OnAfterLabelEdit(e)
+            If e.CancelEdit OrElse e.Label Is Nothing Then Return
+            e.Node.Text = e.Label
+            RaiseEvent AfterLabelEdit(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
+        End Sub
         Public Sub New()
             Nodes = New TreeNodesCollection(MyBase.Nodes)
             HideSelection = False

@@ -442,7 +442,12 @@ Namespace Infragistics.Win.UltraWinToolbars
             MyBase.New(key)
         End Sub
         Public Property Control As Control
+        ''' <summary>Name of the form's control that the tool shows when Control is not set.</summary>
+        Public Property ControlName As String
         Friend Overrides Function MakeItem(inMenu As Boolean) As ToolStripItem
+            If Control Is Nothing AndAlso Not String.IsNullOrEmpty(ControlName) AndAlso Manager IsNot Nothing AndAlso Manager.DockWithinContainer IsNot Nothing Then
+                Control = Manager.DockWithinContainer.Controls.Find(ControlName, True).FirstOrDefault
+            End If
             If Control Is Nothing Then Return New ToolStripLabel
             Return New ToolStripControlHost(Control)
         End Function
@@ -637,6 +642,12 @@ Namespace Infragistics.Win.UltraWinToolbars
         End Sub
         Public ReadOnly Property Tool As ToolBase
     End Class
+    Public Class CancelableToolEventArgs : Inherits CancelEventArgs
+        Public Sub New(tool As ToolBase)
+            Me.Tool = tool
+        End Sub
+        Public ReadOnly Property Tool As ToolBase
+    End Class
     Public Class ToolbarModifiedEventArgs : Inherits EventArgs
         Public Sub New(toolbar As UltraToolbar)
             Me.Toolbar = toolbar
@@ -657,6 +668,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Property ShowToolTips As Boolean = True
 
         Public Event ToolClick As EventHandler(Of ToolClickEventArgs)
+        Public Event BeforeToolActivate As EventHandler(Of CancelableToolEventArgs)
         Public Event ToolValueChanged As EventHandler(Of ToolEventArgs)
         Public Event BeforeToolDropdown As EventHandler(Of BeforeToolDropdownEventArgs)
         Public Event AfterToolDropdown As EventHandler(Of ToolDropdownEventArgs)
@@ -819,7 +831,14 @@ Namespace Infragistics.Win.UltraWinToolbars
             Next
         End Sub
 
+        ''' <summary>Raised before a tool is clicked or its menu opens; a cancel stops it.</summary>
+        Friend Function OnBeforeToolActivate(t As ToolBase) As Boolean
+            Dim a As New CancelableToolEventArgs(t)
+            RaiseEvent BeforeToolActivate(Me, a)
+            Return Not a.Cancel
+        End Function
         Friend Sub OnToolClick(t As ToolBase)
+            If Not OnBeforeToolActivate(t) Then Return
             Dim s = TryCast(t, StateButtonTool)
             If s IsNot Nothing Then s.Checked = Not s.Checked
             RaiseEvent ToolClick(Me, New ToolClickEventArgs(t, Nothing))
@@ -841,6 +860,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Sub ShowPopup(key As String, owner As Control, location As Point)
             Dim p = TryCast(Tools(key), PopupMenuTool)
             If p Is Nothing Then Return
+            If Not OnBeforeToolActivate(p) Then Return
             Dim b As New BeforeToolDropdownEventArgs(p)
             RaiseEvent BeforeToolDropdown(Me, b)
             If b.Cancel Then Return
@@ -860,7 +880,7 @@ Namespace Infragistics.Win.UltraWinToolbars
             Dim menu As New ContextMenuStrip
             AddHandler menu.Opening, Sub(s, e)
                                          Dim p = TryCast(If(Tools.Exists(key), Tools(key), Nothing), PopupMenuTool)
-                                         If p Is Nothing Then e.Cancel = True : Return
+                                         If p Is Nothing OrElse Not OnBeforeToolActivate(p) Then e.Cancel = True : Return
                                          FillMenu(menu.Items, p.Tools)
                                          RaiseEvent AfterToolDropdown(Me, New ToolDropdownEventArgs(p))
                                      End Sub

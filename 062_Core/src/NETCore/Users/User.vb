@@ -4,6 +4,23 @@ Namespace NETCore.Users
 ''' </summary>
 Public Class User
 
+#Region "Jmeno"
+    ''' <summary>
+    ''' Jmeno osoby (prijmeni a jmeno, v_UZIVATELE_Seznam.Uzivatel); NotFound, kdyz osoba neni.
+    ''' </summary>
+    Public Shared Function JmenoUzivatele(ByVal IDUser As Integer, ByVal NotFound As String) As String
+        Dim cm As New SqlCommand("SELECT Uzivatel FROM v_UZIVATELE_Seznam WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDUser)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return NotFound
+            Return CStr(v)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+#End Region
+
 #Region "Stredisko a sklad"
     ''' <summary>
     ''' Stredisko uzivatele (UZIVATELE.set_ID_Stredisko); -1, kdyz neni nastaveno.

@@ -1,0 +1,29 @@
+Namespace NETCore.Users
+''' <summary>
+''' Overovani pristupovych prav prihlaseneho uzivatele (UZIVATELE_Opravneni_Pristupy).
+''' </summary>
+Public Class AccessRightManager
+
+    ''' <summary>
+    ''' True, kdyz je prihlaseny uzivatel supervisor nebo ma pravo IDOpravneni povoleno
+    ''' (Authorized=1). Bez prava se s Zprava=True zobrazi hlaseni.
+    ''' </summary>
+    Public Shared Function OveritOpravneni(ByVal IDOpravneni As Integer, Optional ByVal Zprava As Boolean = True) As Boolean
+        If CurrentConnection.mdCurrent.User.IsSupervisor Then Return True
+        Dim cm As New SqlCommand("SELECT count(*) FROM UZIVATELE_Opravneni_Pristupy WHERE ID_Uzivatel=@ID_Uzivatel AND ID_Opravneni=@ID_Opravneni AND isnull(Authorized,0)=1", Database.Connection)
+        Dim Povoleno As Boolean
+        Try
+            cm.Parameters.AddWithValue("@ID_Uzivatel", CurrentConnection.mdCurrent.User.ID)
+            cm.Parameters.AddWithValue("@ID_Opravneni", IDOpravneni)
+            Povoleno = CInt(cm.ExecuteScalar) > 0
+        Finally
+            Database.Close(cm)
+        End Try
+        If Not Povoleno AndAlso Zprava Then
+            Ixleza.Controls.UI.MsgboxTranslated("Nemáte oprávnění k této akci (" & IDOpravneni & ").", MsgBoxStyle.Exclamation, Nothing, "")
+        End If
+        Return Povoleno
+    End Function
+
+End Class
+End Namespace

@@ -1,0 +1,9 @@
+Namespace NETCore.Users.Enums
+''' <summary>
+''' Druh osob v seznamu Users.UI.GetList.
+''' </summary>
+Public Enum UserTypes
+    ''' <summary>Zamestnanci (UZIVATELE.Je_Zamestnanec).</summary>
+    Employee = 2
+End Enum
+End Namespace

@@ -1,0 +1,60 @@
+Namespace NETCore.Users
+''' <summary>
+''' Seznamy uzivatelu a overeni hesla prihlaseneho uzivatele.
+''' </summary>
+Public Class UI
+
+    ''' <summary>
+    ''' ID osob daneho druhu serazena podle jmena (v_UZIVATELE_Seznam.Uzivatel). Archivovane
+    ''' (UZIVATELE.Archivace=1) a skryte (SystemHidden=1) osoby jsou jen na vyzadani.
+    ''' </summary>
+    Public Shared Function GetList(ByVal Typ As Enums.UserTypes, ByVal VcetneArchivovanych As Boolean, ByVal VcetneSkrytych As Boolean) As Collection
+        Dim Result As New Collection
+        Dim cm As New SqlCommand("SELECT S.ID FROM v_UZIVATELE_Seznam S LEFT JOIN UZIVATELE U ON U.ID=S.ID " &
+                                 "WHERE (@Typ<>2 OR isnull(S.Je_Zamestnanec,0)=1) " &
+                                 "AND (@Archiv=1 OR isnull(U.Archivace,0)=0) " &
+                                 "AND (@Skryte=1 OR isnull(S.SystemHidden,0)=0) ORDER BY S.Uzivatel", Database.Connection)
+        cm.Parameters.AddWithValue("@Typ", CInt(Typ))
+        cm.Parameters.AddWithValue("@Archiv", If(VcetneArchivovanych, 1, 0))
+        cm.Parameters.AddWithValue("@Skryte", If(VcetneSkrytych, 1, 0))
+        Dim dr As SqlDataReader = cm.ExecuteReader
+        Try
+            While dr.Read
+                If Not Result.Contains(CStr(dr("ID"))) Then Result.Add(CInt(dr("ID")), CStr(dr("ID")))
+            End While
+        Finally
+            Database.Close(dr, cm)
+        End Try
+        Return Result
+    End Function
+
+    ''' <summary>
+    ''' Zepta se prihlaseneho uzivatele na heslo; True, kdyz zadane heslo souhlasi s jeho uctem
+    ''' (UZIVATELE_Ucty.Heslo).
+    ''' </summary>
+    Public Shared Function ConfirmPasswordDialog() As Boolean
+        Dim Heslo As String = Nothing
+        Using f As New Form, t As New TextBox, ok As New Button, storno As New Button
+            f.Text = "Potvrzení heslem" : f.FormBorderStyle = FormBorderStyle.FixedDialog
+            f.StartPosition = FormStartPosition.CenterScreen : f.ClientSize = New Size(260, 70)
+            f.MinimizeBox = False : f.MaximizeBox = False
+            t.UseSystemPasswordChar = True : t.SetBounds(10, 10, 240, 20)
+            ok.Text = "OK" : ok.DialogResult = DialogResult.OK : ok.SetBounds(90, 40, 75, 23)
+            storno.Text = "Storno" : storno.DialogResult = DialogResult.Cancel : storno.SetBounds(175, 40, 75, 23)
+            f.Controls.AddRange(New Control() {t, ok, storno})
+            f.AcceptButton = ok : f.CancelButton = storno
+            If f.ShowDialog <> DialogResult.OK Then Return False
+            Heslo = t.Text
+        End Using
+        Dim cm As New SqlCommand("SELECT count(*) FROM UZIVATELE_Ucty WHERE ID_Uzivatel=@ID AND isnull(Heslo,'')=@Heslo", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", CurrentConnection.mdCurrent.User.ID)
+            cm.Parameters.AddWithValue("@Heslo", Heslo)
+            Return CInt(cm.ExecuteScalar) > 0
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+End Class
+End Namespace
