@@ -408,6 +408,12 @@ Namespace Infragistics.Win.UltraWinTree
 
     Public Class UltraTree
         Inherits TreeView
+        Implements ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Public Event AfterSelect2 As EventHandler
         Public Shadows Event AfterSelect As EventHandler(Of SelectEventArgs)
         Public Shadows Event BeforeExpand As EventHandler(Of CancelableNodeEventArgs)
