@@ -79,6 +79,7 @@ Public Class SmerniceTests
         Dim IDFolder = CInt(Value("INSERT INTO SMERNICE_Struktura (ID_Parent, Nazev, Deleted) VALUES (-1, N'Provoz', 0); SELECT SCOPE_IDENTITY()"))
         Dim IDSmernice = CInt(Value("INSERT INTO SMERNICE (ID_Folder, Nazev, Obsah, ID_Typ, ID_Zavedl, Datum_Zavedeni) VALUES (@ID, N'Požární řád', N'{\rtf1 Hasici pristroj je u vchodu.}', 1, 1, getdate()); SELECT SCOPE_IDENTITY()", IDFolder))
         Value("INSERT INTO SMERNICE_Uzivatele (ID_Uzivatel, ID_Smernice, Podepsano) VALUES (1, @ID, 0)", IDSmernice)
+        Value("INSERT INTO FILES (F_Nazev, AttachDocID, AttachDocType, Deleted) VALUES (N'plan_unikovych_cest.pdf', @ID, " & CInt(Core.IO.Files.Enums.AttachDocType.Smernice) & ", 0)", IDSmernice)
         Try
             Using F = Open()
                 Dim Tree = Find(Of UltraTree)(F, "UltraTree1")
@@ -94,10 +95,34 @@ Public Class SmerniceTests
                 Assert.Contains("Hasici pristroj je u vchodu.", Find(Of RichTextBox)(F, "TxtObsah").Text)
                 Assert.EndsWith(" - Správce Admin", Find(Of Control)(F, "CreatedByLabel").Text)
                 Assert.True(Find(Of Control)(F, "BtnPodpis").Visible)
+                ' The view lists the files attached to the directive when it was edited.
+                Dim Files = Find(Of Core.FilesView)(F, "FilesDokumenty").Controls.OfType(Of ListView).Single()
+                Assert.Equal("plan_unikovych_cest.pdf", Files.Items.Cast(Of ListViewItem).Single().Text)
             End Using
         Finally
-            Value("DELETE SMERNICE_Uzivatele WHERE ID_Smernice=@ID; DELETE SMERNICE WHERE ID=@ID", IDSmernice)
+            Value("DELETE FILES WHERE AttachDocID=@ID; DELETE SMERNICE_Uzivatele WHERE ID_Smernice=@ID; DELETE SMERNICE WHERE ID=@ID", IDSmernice)
             Value("DELETE SMERNICE_Struktura WHERE ID=@ID", IDFolder)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DirectivesOfOthersAreClosedToNonSupervisors()
+        Dim Mine = CInt(Value("INSERT INTO SMERNICE (ID_Folder, Nazev, ID_Typ) VALUES (-1, N'Docházka', 1); SELECT SCOPE_IDENTITY()"))
+        Dim Others = CInt(Value("INSERT INTO SMERNICE (ID_Folder, Nazev, ID_Typ) VALUES (-1, N'Pokladna', 1); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SMERNICE_Uzivatele (ID_Uzivatel, ID_Smernice, Podepsano) VALUES (1, @ID, 1)", Mine)
+        Value("INSERT INTO SMERNICE_Uzivatele (ID_Uzivatel, ID_Smernice, Podepsano) VALUES (2, @ID, 0)", Others)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", False, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Try
+            Using F = Open()
+                Dim Tree = Find(Of UltraTree)(F, "UltraTree1")
+                Dim MineNode = Tree.GetNodeByKey(Mine & "_F")
+                Assert.True(MineNode.Enabled)
+                ' Signed: file and user, no lock.
+                Assert.Equal(2, MineNode.LeftImages.Count)
+                Assert.False(Tree.GetNodeByKey(Others & "_F").Enabled)
+            End Using
+        Finally
+            Value("DELETE SMERNICE_Uzivatele WHERE ID_Smernice IN (@ID, " & Others & "); DELETE SMERNICE WHERE ID IN (@ID, " & Others & ")", Mine)
         End Try
     End Sub
 
