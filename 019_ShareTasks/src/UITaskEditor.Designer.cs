@@ -56,7 +56,7 @@ namespace Share.Tasks
 			this.IFormMainBar1.CustomMenus = (System.Collections.Generic.List<Ixleza.Controls.IFormMainBarCustomMenu>)resources.GetObject("IFormMainBar1.CustomMenus");
 			this.IFormMainBar1.DateFrom = new DateTime(2015, 4, 20, 0, 0, 0, 0);
 			this.IFormMainBar1.DateTo = new DateTime(2015, 4, 20, 0, 0, 0, 0);
-			this.IFormMainBar1.DefaultSearchOptions = Ixleza.Controls.SearchOptions.SearchAllFields;
+			this.IFormMainBar1.DefaultSearchOptions = Ixleza.Controls.SearchOptions.Contains;
 			this.IFormMainBar1.Dock = System.Windows.Forms.DockStyle.Top;
 			this.IFormMainBar1.FilterDateFrom = true;
 			this.IFormMainBar1.FilterDateTo = true;
@@ -68,7 +68,7 @@ namespace Share.Tasks
 			this.IFormMainBar1.Padding = new System.Windows.Forms.Padding(10, 10, 0, 10);
 			this.IFormMainBar1.SearchText = "";
 			this.IFormMainBar1.Size = new System.Drawing.Size(734, 35);
-			this.IFormMainBar1.StartDateRange = Ixleza.Controls.IFormMainBar.StartDateRanges.Normal;
+			this.IFormMainBar1.StartDateRange = Ixleza.Controls.IFormMainBar.StartDateRanges.LastDay;
 			this.IFormMainBar1.TabIndex = 1;
 			this.IFormMainBar1.Text = "Naplánované úlohy";
 			this.IFormMainBar1.ViewDateSelector = false;

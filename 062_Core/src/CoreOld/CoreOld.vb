@@ -1,0 +1,7 @@
+''' <summary>
+''' Stare sdilene funkce jadra, jak je casti volaji (Core.CoreOld, New Core.CoreOld). Jsou to
+''' funkce Core.Shared.CoreOld z 038.
+''' </summary>
+Public Class CoreOld
+    Inherits Global.Core.Shared.CoreOld
+End Class
