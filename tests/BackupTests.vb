@@ -11,6 +11,8 @@ Public Class BackupTests
 
     Public Sub New(Fixture As StartFixture)
         F = Fixture
+        ' The ADODB connections that frmBackUp runs on, opened after login as the program's start does.
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
     End Sub
 
     <Fact>

@@ -948,7 +948,7 @@ Public Class IFormMainBar
             Me.iMainToolbar = value
         End Set
     End Property
-    Dim iTextDescription As String
+    Dim iTextDescription As String = ""
     Public Property Description As String
         Get
             Return Me.iTextDescription
