@@ -6,7 +6,7 @@
 Public Class ctlUlohySady
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents Grid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend Grid As Infragistics.Win.UltraWinGrid.UltraGrid
     Private iViewTaskRunButton As Boolean = True
 
     Public Sub New()
