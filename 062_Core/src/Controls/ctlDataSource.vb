@@ -176,7 +176,7 @@ Public Class ctlDataSource
 
     ''' <summary>Text s oddělovači; první řádek jsou názvy sloupců, uvozovky jsou volitelné.</summary>
     Private Shared Function ReadText(ByVal FileName As String) As DataTable
-        Dim Bytes As Byte() = IO.File.ReadAllBytes(FileName)
+        Dim Bytes As Byte() = System.IO.File.ReadAllBytes(FileName)
         Dim Text As String
         Try
             Text = New UTF8Encoding(False, True).GetString(Bytes)

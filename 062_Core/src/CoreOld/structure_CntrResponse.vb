@@ -1,4 +1,4 @@
-Namespace CoreOld
+Partial Public Class CoreOld
     ''' <summary>
     ''' Odpověď výběru z číselníku (Ciselniky.Ciselnik.GetCiselnik): ID vybrané položky, název
     ''' číselníku a hodnoty Val_1 až Val_8 vybrané položky.
@@ -15,4 +15,4 @@ Namespace CoreOld
         Public cn_Value_7 As String
         Public cn_Value_8 As String
     End Structure
-End Namespace
+End Class
