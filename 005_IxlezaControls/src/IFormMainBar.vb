@@ -875,6 +875,7 @@ Public Class IFormMainBar
         LastCompleteQuarter = 12
         LastCompleteSixMonths = 13
         LastCompleteYear = 14
+        CurrentMonth = 20
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges
@@ -917,6 +918,9 @@ Public Class IFormMainBar
                 DateEditorTo.Value = Now
             Case StartDateRanges.LastCompleteMonth
                 DateEditorFrom.Value = Now.AddYears(-1)
+                DateEditorTo.Value = Now
+            Case StartDateRanges.CurrentMonth
+                DateEditorFrom.Value = New Date(Now.Year, Now.Month, 1)
                 DateEditorTo.Value = Now
             Case StartDateRanges.LastCompleteQuarter
 

@@ -18,4 +18,8 @@ Public Enum SearchOptions
     ''' Search through all data that matches the entered value exactly
     ''' </summary>
     Exact
+    ''' <summary>
+    ''' The owning screen matches the entered value itself; no search mode button is checked
+    ''' </summary>
+    Owner
 End Enum

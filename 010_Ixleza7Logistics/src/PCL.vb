@@ -1,16 +1,16 @@
 Imports System.ComponentModel
 Imports System.Data.SqlClient
-Imports Ixleza._7.Core
-Imports Ixleza._7.Core.NETCore
-Imports Ixleza._7.Core.NETCore.Objednavky
-Imports Ixleza._7.Core.NETCore.UI
-Imports Ixleza._7.Core.NETCore.WorldRegions
-Imports Ixleza._7.Core.NETCore.Dopravy
+Imports Core
+Imports Core.NETCore
+Imports Core.NETCore.Objednavky
+Imports Core.NETCore.UI
+Imports Core.NETCore.WorldRegions
+Imports Core.NETCore.Dopravy
 Imports Ixleza.Controls
-Imports Ixleza._7.Core.NETCore.Warehouse
+Imports Core.NETCore.Warehouse
 
 Public Class PCL
-    Implements Ixleza._7.Core.NETCore.Logistics.ILogistics
+    Implements Core.NETCore.Logistics.ILogistics
 
     Public Class RouteInfo
         Event OnLoadStart()

@@ -1,5 +1,5 @@
 Imports Infragistics.Win.UltraWinGrid
-Imports PCL
+Imports Ixleza._7.Logistics.PCL
 
 #Region " Imports "
 

@@ -7,6 +7,9 @@ Imports System.ComponentModel
 Namespace Infragistics.Win.UltraWinToolbars
 
 #Region "Enums"
+    Public Enum RuntimeCustomizationOptions
+        None = 0 : AllowCustomizeDialog = 1 : AllowAltClickToolDragging = 2 : AllowImageEditing = 4
+    End Enum
     Public Enum ToolbarStyle
         [Default] = 0 : Office2000 : OfficeXP : Office2003 : VisualStudio2005 : Office2007 : Office2010 : Office2013 : WindowsVista : ScenicRibbon
         WindowsXP
@@ -714,7 +717,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Property MdiMergeable As Boolean
         Public Property AlwaysShowMenusExpanded As DefaultableBoolean
         Public Property MenuAnimationStyle As Integer
-        Public Property RuntimeCustomizationOptions As Integer
+        Public Property RuntimeCustomizationOptions As RuntimeCustomizationOptions
         Public Property LockToolbars As Boolean
         Public Property StyleSetName As String = ""
         Public Property ShowShortcutsInToolTips As Boolean

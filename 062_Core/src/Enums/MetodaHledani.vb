@@ -57,6 +57,7 @@ Namespace Enums
         Name = Obsahuje
         NaPoradi = Obsahuje
         Nic = Obsahuje
+        Nebyla_vyvolana = -1
         Normal = Obsahuje
         ObsahujeCaseSensitive = Obsahuje
         ObsahujeText = Obsahuje

@@ -1,0 +1,13 @@
+Namespace NETCore.Partneri.Enums
+''' <summary>
+''' Pravni forma partnera, jak ji drzi SYSTEM_Kontakty.TypKontaktu: 0 nerozhodnuto, 1 fyzicka
+''' osoba, 2 firma (pravnicka osoba), 3 pobocka. -1 znamena bez filtru.
+''' </summary>
+Public Enum PravniForma
+    Je_ve_vychozim_stavu = -1
+    Nerozhodnuto = 0
+    Fyzicka_osoba = 1
+    Firma = 2
+    Pobocka = 3
+End Enum
+End Namespace

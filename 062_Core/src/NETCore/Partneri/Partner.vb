@@ -1,0 +1,68 @@
+Namespace NETCore.Partneri
+''' <summary>
+''' Partneri (SYSTEM_Kontakty): udaje drzi Core.Shared.Partneri.Partner (038), tato trida je dedi a
+''' pridava rozhrani casti Partneri (SetNew/GetNew) a odstraneni partnera.
+''' </summary>
+Public Class Partner
+    Inherits Core.[Shared].Partneri.Partner
+
+    Private Shared iInterface As IxlezaInterface_Partner = Nothing
+
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Partner)
+        iInterface = Value
+    End Sub
+
+    Public Shared Function GetNew() As IxlezaInterface_Partner
+        Return iInterface
+    End Function
+
+    ''' <summary>
+    ''' Vysledek Delete. Dvojice jmen (OK/Deleted ...) nesou stejnou hodnotu; volajici pouzivaji obe.
+    ''' </summary>
+    Public Enum DeleteResponse
+        Cancelled = 0
+        OK = 1
+        Deleted = 1
+        DeleteError = 2
+        ErrorOccurred = 2
+        UndeletableVazby = 3
+        Undeletable = 3
+        UnderApprovationLevel = 4
+        NoApproved = 4
+        UnderAccessRightLevel = 5
+        NoRights = 5
+    End Enum
+
+    ''' <summary>
+    ''' Odstrani partnera. Nejde to, kdyz ma karta vyssi provereni (ID_Provereni) nez prihlaseny
+    ''' uzivatel (supervisor smi vse), nebo kdyz se k ni vztahuji doklady, objednavky, karty zbozi
+    ''' ci provozovny. S Ask=True se nejdriv zepta uzivatele.
+    ''' </summary>
+    Public Shared Function Delete(ByVal ID As Integer, ByVal Ask As Boolean) As DeleteResponse
+        Dim cm As New SqlCommand("", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@IDUser", CurrentConnection.mdCurrent.User.ID)
+            If Not CurrentConnection.mdCurrent.User.IsSupervisor Then
+                cm.CommandText = "SELECT count(*) FROM SYSTEM_Kontakty WHERE ID=@ID AND isnull(ID_Provereni,0) > (SELECT isnull(max(ID_Provereni),0) FROM UZIVATELE WHERE ID=@IDUser)"
+                If CInt(cm.ExecuteScalar) > 0 Then Return DeleteResponse.UnderApprovationLevel
+            End If
+            cm.CommandText = "SELECT (SELECT count(*) FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID OR ID_Prijemce=@ID) + " &
+                             "(SELECT count(*) FROM OBJEDNAVKY WHERE ID_Kontakt=@ID OR ID_Prijemce=@ID) + " &
+                             "(SELECT count(*) FROM SKLAD_Produkty WHERE ID_Dodavatel=@ID) + " &
+                             "(SELECT count(*) FROM SYSTEM_Kontakty WHERE ID_Centraly=@ID AND ID<>@ID)"
+            If CInt(cm.ExecuteScalar) > 0 Then Return DeleteResponse.UndeletableVazby
+            If Ask AndAlso Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit vybraný záznam?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Nothing, "") <> MsgBoxResult.Yes Then Return DeleteResponse.Cancelled
+            cm.CommandText = "DELETE FROM SYSTEM_Kontakty WHERE ID=@ID"
+            cm.ExecuteNonQuery()
+            Return DeleteResponse.OK
+        Catch ex As Exception
+            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Return DeleteResponse.DeleteError
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+End Class
+End Namespace

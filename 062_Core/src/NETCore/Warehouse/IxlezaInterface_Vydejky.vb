@@ -1,0 +1,12 @@
+Namespace NETCore.Warehouse
+''' <summary>
+''' Rozhrani vydejek (dodacich listu), ktere implementuje cast Vydej (052, PCLVydejky) a ktere
+''' Vydejka.SetNew pri startu prevezme.
+''' </summary>
+Public MustInherit Class IxlezaInterface_Vydejky
+
+    ''' <summary>Otevre vydejku (dodaci list) s danym ID.</summary>
+    Public MustOverride Sub Open(ByVal ID As Integer)
+
+End Class
+End Namespace

@@ -1,0 +1,17 @@
+Namespace NETCore.Warehouse
+''' <summary>
+''' Sklady (PROVOZOVNY_CIS_Sklady): Core.Shared.NETCore.Sklad.Sklady (038) a nazev skladu.
+''' </summary>
+Public Class Sklady
+    Inherits Core.[Shared].NETCore.Sklad.Sklady
+
+    ''' <summary>
+    ''' Nazev skladu; s SCislem pred nim jeho cislo (Number). Neexistujici sklad da "".
+    ''' </summary>
+    Public Shared ReadOnly Property Name(ByVal ID As Integer, ByVal SCislem As Boolean) As String
+        Get
+            Return Strediska.Stredisko.NazevZaznamu("SELECT Number, Name FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", "Name", ID, SCislem)
+        End Get
+    End Property
+End Class
+End Namespace

@@ -1,0 +1,269 @@
+' Stand-in for Infragistics.Win.UltraWinChart (UltraChart) and Infragistics.UltraChart.* (styles,
+' paint elements, effects), written from what the project's files call. The chart is a Windows
+' Forms control that draws its DataSource's numeric columns as lines, one point per row, with the
+' first text column as the row labels; appearance members are kept.
+Imports System.ComponentModel
+Imports System.Drawing
+Imports Infragistics.UltraChart.Shared.Styles
+Imports Infragistics.UltraChart.Resources.Appearance
+
+Namespace Infragistics.UltraChart.Shared.Styles
+    Public Enum AxisLabelLayoutBehaviors
+        None = 0 : Auto : UseCollection
+    End Enum
+    Public Enum AxisRangeType
+        Automatic = 0 : Custom
+    End Enum
+    Public Enum AxisTickStyle
+        Percentage = 0 : DataInterval : Smart
+    End Enum
+    Public Enum ChartTypeData
+        XAxisValues = 0 : XSeries : YAxisValues : YSeries
+    End Enum
+    Public Enum ColorModels
+        LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style
+    End Enum
+    Public Enum ColorScaling
+        None = 0 : Increasing : Decreasing : Random : Oscillating
+    End Enum
+    Public Enum LegendLocation
+        Left = 0 : Right : Top : Bottom
+    End Enum
+    Public Enum LineDrawStyle
+        Solid = 0 : Dash : Dot : DashDot : DashDotDot
+    End Enum
+    Public Enum PaintElementType
+        None = 0 : SolidFill : Gradient : Hatch : Image : CustomBrush
+    End Enum
+    Public Enum TextOrientation
+        Horizontal = 0 : VerticalLeftFacing : VerticalRightFacing : Custom
+    End Enum
+    Public Enum TooltipStyle
+        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom
+    End Enum
+    Public Enum ChartType
+        LineChart = 0 : ColumnChart : BarChart : AreaChart : PieChart
+    End Enum
+End Namespace
+
+Namespace Infragistics.UltraChart.Resources.Appearance
+    Public Class PaintElement
+        Public Property ElementType As Global.Infragistics.UltraChart.Shared.Styles.PaintElementType
+        Public Property Fill As Color
+        Public Property Stroke As Color
+        Public Property StrokeWidth As Integer
+    End Class
+    Public Class GradientEffect
+        Public Property Enabled As Boolean = True
+    End Class
+    Public Class PaintElementCollection
+        Inherits List(Of PaintElement)
+    End Class
+End Namespace
+
+Namespace Infragistics.Win.UltraWinChart
+
+    Public Class ChartGridLines
+        Public Property AlphaLevel As Byte = 255
+        Public Property Color As Color = Color.Gainsboro
+        Public Property DrawStyle As LineDrawStyle
+        Public Property Visible As Boolean = True
+    End Class
+    Public Class ChartLabelLayout
+        Public Property Behavior As AxisLabelLayoutBehaviors
+    End Class
+    Public Class ChartSeriesLabels
+        Public Property Font As Font
+        Public Property FontColor As Color
+        Public Property FormatString As String = ""
+        Public Property HorizontalAlign As StringAlignment
+        Public Property VerticalAlign As StringAlignment
+        Public Property Orientation As TextOrientation
+        Public Property Visible As Boolean = True
+        Public ReadOnly Property Layout As New ChartLabelLayout
+    End Class
+    Public Class ChartAxisLabels
+        Inherits ChartSeriesLabels
+        Public Property ItemFormatString As String = ""
+        Public ReadOnly Property SeriesLabels As New ChartSeriesLabels
+    End Class
+    Public Class ChartMarginValue
+        Public Property Value As Double
+    End Class
+    Public Class ChartMargin
+        Public ReadOnly Property Near As New ChartMarginValue
+        Public ReadOnly Property Far As New ChartMarginValue
+    End Class
+    Public Class ChartAxis
+        Public Property Extent As Integer
+        Public Property LineColor As Color = Color.Gray
+        Public Property LineThickness As Integer = 1
+        Public Property RangeType As AxisRangeType
+        Public Property RangeMin As Double
+        Public Property RangeMax As Double
+        Public Property TickmarkInterval As Double
+        Public Property TickmarkPercentage As Double
+        Public Property TickmarkStyle As AxisTickStyle
+        Public Property Visible As Boolean = True
+        Public ReadOnly Property Labels As New ChartAxisLabels
+        Public ReadOnly Property MajorGridLines As New ChartGridLines
+        Public ReadOnly Property MinorGridLines As New ChartGridLines
+        Public ReadOnly Property Margin As New ChartMargin
+    End Class
+    Public Class ChartAxes
+        Public Property BackColor As Color
+        Public Property PE As PaintElement
+        Public ReadOnly Property X As New ChartAxis
+        Public ReadOnly Property X2 As New ChartAxis
+        Public ReadOnly Property Y As New ChartAxis
+        Public ReadOnly Property Y2 As New ChartAxis
+        Public ReadOnly Property Z As New ChartAxis
+        Public ReadOnly Property Z2 As New ChartAxis
+    End Class
+    Public Class ChartBorder
+        Public Property Color As Color
+        Public Property DrawStyle As LineDrawStyle
+        Public Property Thickness As Integer
+    End Class
+    Public Class ChartSkin
+        Public ReadOnly Property PEs As New PaintElementCollection
+    End Class
+    Public Class ChartColorModel
+        Public Property AlphaLevel As Byte = 255
+        Public Property ColorBegin As Color = Color.SteelBlue
+        Public Property ColorEnd As Color = Color.SteelBlue
+        Public Property ModelStyle As ColorModels
+        Public Property Scaling As ColorScaling
+        Public ReadOnly Property Skin As New ChartSkin
+    End Class
+    Public Class ChartDataAppearance
+        Public Property SwapRowsAndColumns As Boolean
+        Public Property ZeroAligned As Boolean
+    End Class
+    Public Class ChartEffects
+        Public ReadOnly Property Effects As New List(Of Object)
+    End Class
+    Public Class ChartLegend
+        Public Property BorderStyle As LineDrawStyle
+        Public Property BorderThickness As Integer
+        Public Property DataAssociation As ChartTypeData
+        Public Property FontColor As Color
+        Public Property Location As LegendLocation
+        Public Property SpanPercentage As Integer
+        Public Property Visible As Boolean
+    End Class
+    Public Class ChartTitle
+        Public Property FontColor As Color = Color.Black
+        Public Property Text As String = ""
+        Public Property Visible As Boolean = True
+    End Class
+    Public Class ChartTooltips
+        Public Property Format As TooltipStyle
+        Public Property HighlightFillColor As Color
+        Public Property HighlightOutlineColor As Color
+    End Class
+    Public Class ChartLineAppearance
+        Public Property Thickness As Integer = 1
+    End Class
+
+    Public Class UltraChart
+        Inherits System.Windows.Forms.Control
+        Implements ISupportInitialize
+
+        Private iDataSource As Object
+        Public ReadOnly Property Axis As New ChartAxes
+        Public ReadOnly Property Border As New ChartBorder
+        Public ReadOnly Property ColorModel As New ChartColorModel
+        Public ReadOnly Property Data As New ChartDataAppearance
+        Public ReadOnly Property Effects As New ChartEffects
+        Public ReadOnly Property Legend As New ChartLegend
+        Public ReadOnly Property LineChart As New ChartLineAppearance
+        Public ReadOnly Property TitleTop As New ChartTitle
+        Public ReadOnly Property TitleBottom As New ChartTitle
+        Public ReadOnly Property TitleLeft As New ChartTitle
+        Public ReadOnly Property TitleRight As New ChartTitle
+        Public ReadOnly Property Tooltips As New ChartTooltips
+        Public Property ChartType As ChartType
+        Public Property BorderStyle As System.Windows.Forms.BorderStyle
+        Public Property TextRenderingHint As System.Drawing.Text.TextRenderingHint
+
+        Public Sub New()
+            Me.DoubleBuffered = True
+            Me.BackColor = Color.White
+        End Sub
+
+        Public Property DataSource As Object
+            Get
+                Return iDataSource
+            End Get
+            Set(value As Object)
+                iDataSource = value
+                Invalidate()
+            End Set
+        End Property
+
+        Public Sub ResetData()
+            iDataSource = Nothing
+            Invalidate()
+        End Sub
+
+        ''' <summary>Rows of the bound table as (label, values); numeric columns only, DBNull as 0.</summary>
+        Public Function Series() As List(Of KeyValuePair(Of String, Double()))
+            Dim Result As New List(Of KeyValuePair(Of String, Double()))
+            Dim dt As DataTable = TryCast(iDataSource, DataTable)
+            If dt Is Nothing AndAlso TypeOf iDataSource Is DataView Then dt = DirectCast(iDataSource, DataView).ToTable
+            If dt Is Nothing Then Return Result
+            For Each r As DataRow In dt.Rows
+                Dim Label As String = ""
+                Dim Values As New List(Of Double)
+                For Each c As DataColumn In dt.Columns
+                    If c.DataType Is GetType(String) Then
+                        If Label.Length = 0 Then Label = r(c) & ""
+                    ElseIf IsDBNull(r(c)) Then
+                        Values.Add(0)
+                    Else
+                        Values.Add(Convert.ToDouble(r(c)))
+                    End If
+                Next
+                Result.Add(New KeyValuePair(Of String, Double())(Label, Values.ToArray))
+            Next
+            Return Result
+        End Function
+
+        Protected Overrides Sub OnPaint(e As System.Windows.Forms.PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim g As Graphics = e.Graphics
+            Dim Top As Integer = 4
+            If TitleTop.Visible AndAlso TitleTop.Text.Length > 0 Then
+                Using b As New SolidBrush(TitleTop.FontColor)
+                    g.DrawString(TitleTop.Text, Font, b, 4, 2)
+                End Using
+                Top += Font.Height + 4
+            End If
+            Dim Points = Series()
+            If Points.Count = 0 Then Exit Sub
+            Dim Max As Double = 0
+            For Each p In Points
+                For Each v In p.Value
+                    Max = Math.Max(Max, v)
+                Next
+            Next
+            If Max <= 0 Then Max = 1
+            Dim Area As New Rectangle(4, Top, Math.Max(1, Width - 8), Math.Max(1, Height - Top - 4))
+            Dim StepX As Single = CSng(Area.Width / Math.Max(1, Points.Count - 1))
+            Using pen As New Pen(ColorModel.ColorBegin, Math.Max(1, LineChart.Thickness))
+                For s As Integer = 0 To Points(0).Value.Length - 1
+                    For i As Integer = 1 To Points.Count - 1
+                        If Points(i).Value.Length <= s Then Continue For
+                        g.DrawLine(pen, Area.Left + StepX * (i - 1), CSng(Area.Bottom - Points(i - 1).Value(s) / Max * Area.Height), Area.Left + StepX * i, CSng(Area.Bottom - Points(i).Value(s) / Max * Area.Height))
+                    Next
+                Next
+            End Using
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+End Namespace
