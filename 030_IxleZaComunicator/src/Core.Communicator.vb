@@ -32,7 +32,7 @@ Public Class PCL
     ''' The statement updates rather than inserts, so it fills the row whose ID NewID returns. The
     ''' event is raised whatever the row count.
     ''' </summary>
-    Public Sub SendMessage(ByVal IDPrijemce As Integer, ByVal Text As String, ByVal Priorita As Core.NETCore.Communicator.Enums.MessagePriority, ByVal EventType As Core.NETCore.Events.Enums.Events)
+    Public Sub SendMessage(ByVal IDPrijemce As Integer, ByVal Text As String, ByVal Priorita As Core.NETCore.Communicator.Enums.MessagePriority, ByVal EventType As Core.NETCore.Events.Enums.Events) Implements Core.NETCore.Communicator.IxlezaInterface_Communicator.SendMessage
         Dim cmd As New SqlClient.SqlCommand(" UPDATE  NETCOM_Messages " _
                                   & "SET    Datum=GetDate(), " _
                                   & "       ID_Odesilatel=" & Core.CurrentConnection.mdCurrent.User.ID & ", " _

@@ -290,6 +290,7 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Public ReadOnly Property Override As UltraGridOverride
         Public ReadOnly Property GroupByBox As New GroupByBox
+        Public ReadOnly Property Appearances As New AppearancesCollection
         Public ReadOnly Property UIElement As UltraGridUIElement
         Public ReadOnly Property ValueLists As New ValueListsCollection
         Public ReadOnly Property Grid2 As UltraGrid
@@ -388,6 +389,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub New(key As String, parentIndex As Integer)
             Me.Key = key : ParentIndex = parentIndex
             Columns = New ColumnsCollection(Me)
+            SortedColumns = New SortedColumnsCollection(Me)
         End Sub
         Public Property Key As String
         Public Property Index As Integer
@@ -403,7 +405,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property ColHeadersVisible As Boolean = True
         Public Property CardView As Boolean
         Public Property Header As New BandHeader
-        Public ReadOnly Property SortedColumns As New List(Of UltraGridColumn)
+        Public ReadOnly Property SortedColumns As SortedColumnsCollection
         Public ReadOnly Property Summaries As New List(Of Object)
         Public ReadOnly Property Layout2 As UltraGridLayout
             Get
@@ -418,6 +420,34 @@ Namespace Infragistics.Win.UltraWinGrid
             End If
         End Sub
     End Class
+    ''' <summary>The band's sort columns; adding by key sorts the bound rows (grouping shows as the sort).</summary>
+    Public Class SortedColumnsCollection
+        Inherits List(Of UltraGridColumn)
+        Private ReadOnly _band As UltraGridBand
+        Friend Sub New(band As UltraGridBand)
+            _band = band
+        End Sub
+        Public Overloads Function Add(key As String, descending As Boolean, groupBy As Boolean) As UltraGridColumn
+            If Not _band.Columns.Exists(key) Then _band.Columns.Add(New UltraGridColumn(key))
+            Dim col = _band.Columns(key)
+            col.SortIndicator = If(descending, SortIndicator.Descending, SortIndicator.Ascending)
+            If Not Contains(col) Then MyBase.Add(col)
+            ApplySort()
+            Return col
+        End Function
+        Public Shadows Sub Clear()
+            MyBase.Clear()
+            ApplySort()
+        End Sub
+        Private Sub ApplySort()
+            If _band.Layout Is Nothing Then Return
+            Dim dv = _band.Layout.Grid.BoundView
+            If dv Is Nothing Then Return
+            Dim keys = Me.Where(Function(c) dv.Table.Columns.Contains(c.Key)).Select(Function(c) "[" & c.Key & "]" & If(c.SortIndicator = SortIndicator.Descending, " DESC", ""))
+            dv.Sort = String.Join(",", keys)
+        End Sub
+    End Class
+
     Public Class BandHeader
         Public Property Caption As String = ""
         Public Property Appearance As New Appearance

@@ -317,4 +317,104 @@ Namespace Infragistics.Win.Misc
         Inherits UIElement
     End Class
 
+#Region "Desktop alert"
+    Public Enum AnimationScrollDirection
+        [Default] = 0 : DownToUp : UpToDown : LeftToRight : RightToLeft
+    End Enum
+    Public Enum MultipleWindowDisplayStyle
+        [Default] = 0 : Ripple : Tiled
+    End Enum
+    Public Enum DesktopAlertLinkType
+        Caption = 0 : Text : Footer : Hyperlink
+    End Enum
+
+    Public Class UltraDesktopAlertButton
+        Public Property Key As String = ""
+        Public Property Appearance As New Appearance
+        Public Property ToolTipText As String = ""
+    End Class
+
+    ''' <summary>One shown alert window; a pinned one does not close by itself.</summary>
+    Public Class UltraDesktopAlertWindowInfo
+        Public Property Caption As String
+        Public Property Text As String
+        Public Property Image As Image
+        Public Property Pinned As Boolean
+        Public Property Window As Form
+    End Class
+
+    Public Class AlertButtonClickedEventArgs
+        Inherits EventArgs
+        Public Property Button As UltraDesktopAlertButton
+        Public Property WindowInfo As UltraDesktopAlertWindowInfo
+    End Class
+    Public Class DesktopAlertClosedEventArgs
+        Inherits EventArgs
+        Public Property WindowInfo As UltraDesktopAlertWindowInfo
+    End Class
+    Public Class DesktopAlertLinkClickedEventArgs
+        Inherits EventArgs
+        Public Property LinkType As DesktopAlertLinkType
+        Public Property WindowInfo As UltraDesktopAlertWindowInfo
+    End Class
+
+    ''' <summary>
+    ''' Shows each alert as a small top-most window in the screen's lower right corner (later ones
+    ''' stacked above), with the buttons of AlertButtons; it closes after AutoCloseDelay ms unless
+    ''' pinned.
+    ''' </summary>
+    Public Class UltraDesktopAlert
+        Inherits Component
+        Public Event AlertButtonClicked(sender As Object, e As AlertButtonClickedEventArgs)
+        Public Event DesktopAlertClosed(sender As Object, e As DesktopAlertClosedEventArgs)
+        Public Event DesktopAlertLinkClicked(sender As Object, e As DesktopAlertLinkClickedEventArgs)
+        Public Property ImageSize As New Size(32, 32)
+        Public Property CaptionAreaAppearance As New Appearance
+        Public Property Appearance As New Appearance
+        Public Property AnimationScrollDirectionAutoClose As AnimationScrollDirection
+        Public Property MultipleWindowDisplayStyle As MultipleWindowDisplayStyle
+        Public Property TreatCaptionAsLink As DefaultableBoolean
+        Public Property TreatTextAsLink As DefaultableBoolean
+        Public Property AutoCloseDelay As Integer = 5000
+        Public ReadOnly Property AlertButtons As New List(Of UltraDesktopAlertButton)
+        Private ReadOnly _open As New List(Of UltraDesktopAlertWindowInfo)
+
+        Public Function Show(caption As String, text As String, image As Image) As UltraDesktopAlertWindowInfo
+            Dim info As New UltraDesktopAlertWindowInfo With {.Caption = caption, .Text = text, .Image = image}
+            Dim f As New Form With {.FormBorderStyle = FormBorderStyle.FixedToolWindow, .TopMost = True, .ShowInTaskbar = False,
+                                    .StartPosition = FormStartPosition.Manual, .Size = New Size(320, 120), .Text = caption}
+            Dim pic As New PictureBox With {.Image = image, .SizeMode = PictureBoxSizeMode.Zoom, .Size = ImageSize, .Location = New Point(6, 6)}
+            Dim lbl As New Label With {.Text = text, .Location = New Point(ImageSize.Width + 12, 6), .Size = New Size(300 - ImageSize.Width - 12, 60)}
+            f.Controls.Add(pic) : f.Controls.Add(lbl)
+            Dim x As Integer = 6
+            For Each b In AlertButtons
+                Dim btn As New Button With {.Size = New Size(24, 24), .Location = New Point(x, 66)}
+                btn.Image = TryCast(b.Appearance.Image, Image)
+                If btn.Image Is Nothing Then btn.Text = b.Key
+                Dim thisButton = b
+                AddHandler btn.Click, Sub() RaiseEvent AlertButtonClicked(Me, New AlertButtonClickedEventArgs With {.Button = thisButton, .WindowInfo = info})
+                f.Controls.Add(btn)
+                x += 28
+            Next
+            Dim area = Screen.PrimaryScreen.WorkingArea
+            f.Location = New Point(area.Right - f.Width - 8, area.Bottom - (f.Height + 8) * (_open.Count + 1))
+            info.Window = f
+            _open.Add(info)
+            AddHandler f.FormClosed, Sub()
+                                         _open.Remove(info)
+                                         RaiseEvent DesktopAlertClosed(Me, New DesktopAlertClosedEventArgs With {.WindowInfo = info})
+                                     End Sub
+            Dim t As New Timer With {.Interval = Math.Max(1, AutoCloseDelay)}
+            AddHandler t.Tick, Sub()
+                                   If info.Pinned Then Return
+                                   t.Dispose()
+                                   f.Close()
+                               End Sub
+            f.Show()
+            t.Start()
+            Return info
+        End Function
+    End Class
+#End Region
+
 End Namespace

@@ -263,6 +263,8 @@ End Namespace
 Namespace Infragistics.Win.UltraWinGrid
     Public Enum ScrollBounds
         [Default] = 0
+        ScrollToFill
+        ScrollToLastItem
     End Enum
     Public Enum ScrollStyle
         [Default] = 0

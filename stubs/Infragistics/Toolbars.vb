@@ -258,6 +258,10 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Sub New(key As String)
             MyBase.New(key)
         End Sub
+        ''' <summary>Key and the key of its option set (empty: none).</summary>
+        Public Sub New(key As String, optionSetKey As String)
+            MyBase.New(key)
+        End Sub
         Private _checked As Boolean
         Private _set As OptionSet
         Public Property MenuDisplayStyle As StateButtonMenuDisplayStyle

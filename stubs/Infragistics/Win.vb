@@ -359,6 +359,10 @@ Namespace Infragistics.Win
         Public Sub New(key As String)
             Me.Key = key
         End Sub
+        ''' <summary>Key and the designer's hash of it; the hash is not needed.</summary>
+        Public Sub New(key As String, hash As Integer)
+            Me.Key = key
+        End Sub
         Public Property Key As String
         Public Property BackColor As Color
             Get

@@ -6,5 +6,9 @@ Public Enum SystemState
     AP_STARTING = 0
     AP_WORKING = 1
     AP_ENDING = 2
+    ''' <summary>Program bezi (ne v navrhari): po prihlaseni, jako AP_WORKING.</summary>
+    Runtime = AP_WORKING
+    ''' <summary>Jadro je pripravene (po prihlaseni), jako AP_WORKING.</summary>
+    Initialized = AP_WORKING
 End Enum
 End Namespace

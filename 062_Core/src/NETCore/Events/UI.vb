@@ -4,7 +4,7 @@ Namespace NETCore.Events
 ''' Core.Shared.Events.UI (038); tato trida ho dedi a pridava hlidani udalosti a oznameni o
 ''' prihlaseni a odhlaseni uzivatele.
 ''' </summary>
-Public Class UI
+Partial Public Class UI
     Inherits Core.[Shared].Events.UI
 
 #Region "Prihlaseni"
@@ -12,6 +12,7 @@ Public Class UI
     ''' Oznami ostatnim klientum prihlaseni uzivatele.
     ''' </summary>
     Public Shared Sub LogInUser()
+        UIUser.UserState = Enums.ConnectedUserState.Login
         AddEvent(InterfaceDefinition.Enums.Events.USER_Connect)
     End Sub
 
@@ -19,6 +20,7 @@ Public Class UI
     ''' Oznami ostatnim klientum odhlaseni uzivatele.
     ''' </summary>
     Public Shared Sub LogOutUser()
+        UIUser.UserState = Enums.ConnectedUserState.Logout
         AddEvent(InterfaceDefinition.Enums.Events.USER_Disconnect)
     End Sub
 #End Region

@@ -1,9 +1,34 @@
 Namespace NETCore.Events.Enums
 ''' <summary>
-''' Udalosti, ktere provazi zpravy komunikatoru.
+''' Udalosti mezi klienty (_Sysevents.ID_Event). Cisla prihlaseni, odhlaseni a zprav jsou ta, ktera
+''' zapisuje InterfaceDefinition.Enums.Events (USER_Connect, NETCOM_New...Message).
 ''' </summary>
 Public Enum Events
+    ''' <summary>Prihlaseni uzivatele (USER_Connect).</summary>
+    UserLogin = 1
+    SignIn = UserLogin
+    ''' <summary>Odhlaseni uzivatele (USER_Disconnect).</summary>
+    SignOut = 2
+    ''' <summary>Zmena stavu uzivatele (USER_StateChange).</summary>
+    UserDetailChanged = 3
     ''' <summary>Pridani nebo zmena smernice.</summary>
     ATACH_DOC_SMERNICE = 41
+    ''' <summary>Zprava uzivateli (NETCOM_NewPublicMessage).</summary>
+    PublicMessage = 101
+    ''' <summary>Nova soukroma zprava (NETCOM_NewPrivateMessage).</summary>
+    NewMessage = 102
+    ''' <summary>Systemova zprava (NETCOM_NewSystemMessage).</summary>
+    AdminMessage = 103
+    ''' <summary>Odeslana zprava komunikatoru.</summary>
+    MessageSend = 104
+    ''' <summary>Prijata zprava komunikatoru (NewMessage).</summary>
+    MessageRecived = NewMessage
+    EventMessageReceive = NewMessage
+    ''' <summary>Prijata systemova zprava (AdminMessage).</summary>
+    SystemMessageRecived = AdminMessage
+    EventUserNMessageRead_DoRefreshUI = 105
+    ''' <summary>Prihlaseni partnera pres internetove rozhrani (ESHOP_CustomerLogIn).</summary>
+    PublicUserLogin = 1005
+    EventGoOnline_DoRefreshUI = -98
 End Enum
 End Namespace

@@ -1,0 +1,13 @@
+Namespace NETCore.Events.Enums
+''' <summary>
+''' Udalosti uvnitr jednoho klienta (UI.UIPrivate.AddEvent -> FormPrivateEventsHandler.PrivateEventHandled).
+''' </summary>
+Public Enum EventsPrivate
+    EventRefreshUI = 1
+    EventDocumentSave = 2
+    MessageChange = 3
+    MessageRead = 4
+    RefreshComunicator = 5
+    ShowEditContactList = 6
+End Enum
+End Namespace

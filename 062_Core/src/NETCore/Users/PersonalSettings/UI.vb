@@ -1,0 +1,42 @@
+Namespace NETCore.Users.PersonalSettings
+''' <summary>
+''' Osobni nastaveni prihlaseneho uzivatele.
+''' </summary>
+Public Class UI
+    ''' <summary>
+    ''' Otevre oddil nastaveni; oddil alerts: ktera informacni okna se uzivateli zobrazuji.
+    ''' </summary>
+    Public Shared Sub ShowPersonalSetting(Optional ByVal Section As Enums.PersonalSettingSectionList = Enums.PersonalSettingSectionList.alerts)
+        Dim IDUser As Integer = Core.CurrentConnection.mdCurrent.User.ID
+        Dim Options As New List(Of KeyValuePair(Of Integer, String)) From {
+            New KeyValuePair(Of Integer, String)(Settings.User.Alerts.SET_OnUserLogin, "Přihlášení uživatele"),
+            New KeyValuePair(Of Integer, String)(Settings.User.Alerts.SET_OnPublicMessage, "Nová zpráva"),
+            New KeyValuePair(Of Integer, String)(Settings.User.Alerts.SET_OnPartnerLogin, "Přihlášení partnera")}
+        Using f As New Form
+            f.Text = "Informační okna"
+            f.FormBorderStyle = FormBorderStyle.FixedDialog
+            f.StartPosition = FormStartPosition.CenterScreen
+            f.ClientSize = New Size(260, 40 + Options.Count * 26)
+            Dim Boxes As New List(Of CheckBox)
+            For i As Integer = 0 To Options.Count - 1
+                Dim cb As New CheckBox With {.Text = Options(i).Value, .Location = New Point(12, 8 + i * 26), .AutoSize = True}
+                Select Case Options(i).Key
+                    Case Settings.User.Alerts.SET_OnUserLogin : cb.Checked = Settings.User.Alerts.Alert_OnUserLogin(IDUser)
+                    Case Settings.User.Alerts.SET_OnPublicMessage : cb.Checked = Settings.User.Alerts.Alert_OnPublicMessage(IDUser)
+                    Case Else : cb.Checked = Settings.User.Alerts.Alert_OnPartnerLogin(IDUser)
+                End Select
+                Boxes.Add(cb)
+                f.Controls.Add(cb)
+            Next
+            Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Location = New Point(174, 10 + Options.Count * 26)}
+            f.Controls.Add(ok)
+            f.AcceptButton = ok
+            If f.ShowDialog() = DialogResult.OK Then
+                For i As Integer = 0 To Options.Count - 1
+                    Settings.User.Alerts.WriteFlag(Options(i).Key, IDUser, Boxes(i).Checked)
+                Next
+            End If
+        End Using
+    End Sub
+End Class
+End Namespace
