@@ -55,7 +55,7 @@ Public Class ShowLastMessage
     End Sub
 
 
-    Private Sub eh_eEventHandled(ByVal IDEvent As Events, ByVal ReceiveType As EventReceiveType)
+    Private Sub eh_eEventHandled(ByVal IDEvent As Events, ByVal ReceiveType As EventReceiveType) Handles SystemEvents.GlobalEventHandled
         Try
             ' Alerts appear only while the user is logged in and the core is initialized, and
             ' never for the Fire receive type. And evaluates all three operands even when the
