@@ -146,8 +146,12 @@ Namespace Infragistics.Win.UltraWinEditors
             End Get
         End Property
         Public Property SelectedText2 As String
+        Private _lastValue As String = ""
+        ''' <summary>ValueChanged comes only when the text differs (Mono raises TextChanged for an equal text too).</summary>
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
+            If String.Equals(_lastValue, Text, StringComparison.Ordinal) Then Return
+            _lastValue = Text
             RaiseEvent ValueChanged(Me, e)
         End Sub
         Public Sub OnEditorButtonClick(button As EditorButton)
