@@ -7,7 +7,7 @@ Imports IxleZa.Comunicator
 ''' Menu key MAIN_MESSAGES (IxleZa.Comunicator.frmCommCenter) and the compose panel
 ''' (ctlSystemMessages) through 030's own code on the SQL Server stand-in: the centre lists the
 ''' user's unread messages and previews the chosen one; a message sent to another user arrives in
-''' his centre; messages are marked read one by one or all at once.
+''' his centre and pops up an alert there; messages are marked read one by one or all at once.
 ''' </summary>
 <Collection("Start")>
 Public Class ComunicatorTests
@@ -196,5 +196,31 @@ Public Class ComunicatorTests
             Click(F, "Konverzace")
             Assert.Equal({"Ve dvě.", "Kdy přijdeš?"}, Texts(F).OrderBy(Function(t) t.Length).ToArray)
         End Using
+    End Sub
+    <Fact>
+    Public Sub NewMessageFromAnotherClientPopsUpAnAlert()
+        Core.NETCore.Events.UI.UIUser.UserState = Core.NETCore.Events.Enums.ConnectedUserState.Login
+        Dim Alerts As New ShowLastMessage
+        Core.NETCore.Events.UI.WatchInterval = 100
+        Core.NETCore.Events.UI.InitWatch()
+        Core.NETCore.Events.UI.StartWatch()
+        Try
+            ' What the sender's client writes: the message and the event for the recipient.
+            Message(Recipient, Admin, 1, "Zavolej mi")
+            Core.[Shared].Events.UI.AddEvent(CInt(Core.NETCore.Events.Enums.Events.NewMessage), New List(Of Integer) From {Admin})
+            Dim Alert As Form = Nothing
+            Dim Until = DateTime.Now.AddSeconds(5)
+            While Alert Is Nothing AndAlso DateTime.Now < Until
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+                Alert = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = "Malý Petr")
+            End While
+            Assert.NotNull(Alert)
+            Assert.Contains(Alert.Controls.OfType(Of Label), Function(l) l.Text = "Zavolej mi")
+            Alert.Close()
+        Finally
+            Core.NETCore.Events.UI.StopWatch()
+            Alerts.Dispose()
+        End Try
     End Sub
 End Class
