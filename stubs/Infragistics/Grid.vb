@@ -273,7 +273,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property PriorityScrolling As Boolean
         Public Property ScrollBarLook As Object
         Public Property Scrollbars As Scrollbars
-        Public ReadOnly Property Appearances As New AppearancesCollection
         Public Property SplitterBarVerticalAppearance As New Appearance
         Public Property UseFixedHeaders As Boolean
         Friend ReadOnly Grid As UltraGrid
