@@ -47,6 +47,23 @@ Public Class LogisticsTests
         Assert.True(Done())
     End Sub
 
+    ''' <summary>
+    ''' True while a background load of the screen (the route load, the route's statistics) runs.
+    ''' </summary>
+    Private Shared Function Busy(o As Object) As Boolean
+        For Each Field In o.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly)
+            Dim v = Field.GetValue(o)
+            If TypeOf v Is System.ComponentModel.BackgroundWorker AndAlso DirectCast(v, System.ComponentModel.BackgroundWorker).IsBusy Then Return True
+            If v IsNot Nothing AndAlso Not TypeOf v Is System.ComponentModel.BackgroundWorker AndAlso v.GetType().Assembly Is GetType(Ixleza._7.Logistics.PCL).Assembly AndAlso Busy(v) Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>Lets the screen's background loads finish (a load still running is not restarted).</summary>
+    Private Shared Sub WaitIdle(F As Form)
+        WaitFor(Function() Not Busy(F))
+    End Sub
+
     Private Shared Function RowOf(Grid As UltraGrid, Column As String, Value As Object) As UltraGridRow
         For i As Integer = 0 To Grid.Rows.Count - 1
             If Object.Equals(Grid.Rows(i).Cells(Column).Value, Value) Then Return Grid.Rows(i)
@@ -64,14 +81,18 @@ Public Class LogisticsTests
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) FindAll(Of T)(x).Concat(If(TypeOf x Is T, {DirectCast(x, T)}, {})))
     End Function
 
-    ''' <summary>Runs Action, answering every message box it shows with Answer; returns their count.</summary>
-    Private Shared Function AnsweringMessageBoxes(Action As Action, Answer As DialogResult) As Integer
+    ''' <summary>
+    ''' Runs Action, answering every message box (or dialog, after Fill) it shows with Answer;
+    ''' returns their count.
+    ''' </summary>
+    Private Shared Function AnsweringMessageBoxes(Action As Action, Answer As DialogResult, Optional Fill As Action(Of Form) = Nothing) As Integer
         Dim Answered As New List(Of Form)
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
                                       Dim Box = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Answered.Contains(f))
                                       If Box Is Nothing Then Return
                                       Answered.Add(Box)
+                                      If Fill IsNot Nothing Then Fill(Box)
                                       Box.BeginInvoke(New MethodInvoker(Sub() Box.DialogResult = Answer))
                                   End Sub
             Tick.Start()
@@ -87,8 +108,7 @@ Public Class LogisticsTests
     ''' delivery note issues 4 units at 100 (12 kg); a note at 03:00 counts for yesterday (the day
     ''' starts at 04:00). An open order for 20 units at 50 has 6 released in the warehouse, which
     ''' holds 16: 6 are confirmed (18 kg) and 10 more can be prepared (30 kg); a later order for the
-    ''' same product gets nothing and stays out. A note without a route goes under the placeholder
-    ''' (no limit, so any weight warns); a route within its limit shows no warning.
+    ''' same product gets nothing and stays out. A route within its limit shows no warning.
     ''' </summary>
     <Fact>
     Public Sub LOGIS_RouteLoad_SumsTodaysNotesAndPreparableOrdersPerRoute()
@@ -100,8 +120,6 @@ Public Class LogisticsTests
         Insert("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_Produkt, Mnozstvi_Vydej, Cena_MJ_PoSleve, Cena_Celkem_PoSleve) VALUES (@p0, 1, @p1, 4, 100, 400)", Note, Product)
         Dim NightNote = Insert("INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, Je_Interni, ID_Dodavatel, ID_Prijemce, ID_Doprava) VALUES (2, @p0, 0, @p1, @p1, @p2)", Date.Today.AddHours(3), Partner, Route)
         Insert("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_Produkt, Mnozstvi_Vydej, Cena_MJ_PoSleve, Cena_Celkem_PoSleve) VALUES (@p0, 1, @p1, 100, 10, 1000)", NightNote, Product)
-        Dim NoRouteNote = Insert("INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, Je_Interni, ID_Dodavatel, ID_Prijemce) VALUES (2, @p0, 0, @p1, @p1)", Date.Today.AddHours(13), Partner)
-        Insert("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_Produkt, Mnozstvi_Vydej, Cena_MJ_PoSleve) VALUES (@p0, 1, @p1, 1, 100)", NoRouteNote, Product)
         Dim NorthRoute = Insert("INSERT INTO DOPRAVA_CIS_SkupinyDoprav (NazevDopravy, LimitVahy) VALUES (N'Trasa Sever', 100)")
         Dim NorthNote = Insert("INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, Je_Interni, ID_Dodavatel, ID_Prijemce, ID_Doprava) VALUES (2, @p0, 0, @p1, @p1, @p2)", Date.Today.AddHours(14), Partner, NorthRoute)
         Insert("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_Produkt, Mnozstvi_Vydej, Cena_MJ_PoSleve) VALUES (@p0, 1, @p1, 1, 100)", NorthNote, Product)
@@ -130,15 +148,17 @@ Public Class LogisticsTests
                 Assert.Equal(1200D, Row.Cells("TotalAmount").Value)
                 ' Over the limit: the total carries the warning.
                 Assert.Equal("APWarn", Row.Cells("WeightTotal").Appearance.Key)
-                Dim NoRoute = RowOf(Grid, "RouteID", -1)
-                Assert.Equal("<trasa není nastavena>", NoRoute.Cells("RouteName").Value)
-                Assert.Equal(0D, NoRoute.Cells("WeightLimit").Value)
                 ' Within its limit: no warning.
                 Assert.Equal("APOk", RowOf(Grid, "RouteID", NorthRoute).Cells("WeightTotal").Appearance.Key)
 
-                ' The route's lines and its last 35 days.
+                ' The route's lines and its last 35 days, once the loads the list started are done.
+                WaitIdle(F)
+                DirectCast(Grid, DataGridView).ClearSelection()
+                Application.DoEvents()
+                WaitIdle(F)
                 Row.Selected = True
                 Application.DoEvents()
+                WaitIdle(F)
                 Dim Lines = Find(Of Core.IxleZaGrid)(Find(Of Control)(F, "CtlRoutePreview1"), "IxleZaGrid1")
                 Assert.Equal(2, Lines.Rows.Count)
                 Dim OrderLine = RowOf(Lines, "IDOrderItem", Item)
@@ -147,14 +167,77 @@ Public Class LogisticsTests
                 Assert.Equal("Dodací list", RowOf(Lines, "IDDeliveryNote", Note).Cells("TypeName").Value)
 
                 Dim Chart = Find(Of Infragistics.Win.UltraWinChart.UltraChart)(F, "UC1")
-                WaitFor(Function() TypeOf Chart.DataSource Is DataTable)
+                Assert.IsType(Of DataTable)(Chart.DataSource)
                 Dim Days = DirectCast(Chart.DataSource, DataTable)
                 Assert.Equal(35, Days.Rows.Count)
                 Dim Yesterday = Days.Rows.Cast(Of DataRow).Single(Function(r) CStr(r("PeriodName")).StartsWith(Date.Today.AddDays(-1).ToString("yyyy.MM.dd")))
                 Assert.Equal(3, CInt(Yesterday("VahaSkupina")))
+                WaitIdle(F)
             End Using
         Finally
-            Value("DELETE OBJEDNAVKY_Polozky_Release; DELETE OBJEDNAVKY_Polozky; DELETE OBJEDNAVKY; DELETE SKLAD_Karty; DELETE DOKLADY_Polozky; DELETE DOKLADY_Prijemky; DELETE SKLAD_Produkty; DELETE SYSTEM_Kontakty; DELETE DOPRAVA_CIS_SkupinyDoprav")
+            Value("DELETE FROM OBJEDNAVKY_Polozky_Release; DELETE FROM OBJEDNAVKY_Polozky; DELETE FROM OBJEDNAVKY; DELETE FROM SKLAD_Karty; DELETE FROM DOKLADY_Polozky; DELETE FROM DOKLADY_Prijemky; DELETE FROM SKLAD_Produkty; DELETE FROM SYSTEM_Kontakty; DELETE FROM DOPRAVA_CIS_SkupinyDoprav")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A note without a route goes under the placeholder; with no limit any weight warns.
+    ''' </summary>
+    <Fact>
+    Public Sub LOGIS_RouteLoad_NotesWithoutRouteGoUnderThePlaceholder()
+        Dim Product = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, DINFO_Vaha) VALUES (N'OLJ-5', 2)")
+        Dim Note = Insert("INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, Je_Interni) VALUES (2, @p0, 0)", Date.Today.AddHours(13))
+        Insert("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_Produkt, Mnozstvi_Vydej, Cena_MJ_PoSleve) VALUES (@p0, 1, @p1, 1, 100)", Note, Product)
+        Try
+            Using F As New Ixleza._7.Logistics.frmRouteLoadPreview
+                F.Show()
+                Dim Grid = Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1")
+                WaitFor(Function() Grid.Enabled AndAlso RowOf(Grid, "RouteID", -1) IsNot Nothing)
+                Dim NoRoute = RowOf(Grid, "RouteID", -1)
+                Assert.Equal("<trasa není nastavena>", NoRoute.Cells("RouteName").Value)
+                Assert.Equal(2D, NoRoute.Cells("WeightTotal").Value)
+                Assert.Equal(0D, NoRoute.Cells("WeightLimit").Value)
+                Assert.Equal("APWarn", NoRoute.Cells("WeightTotal").Appearance.Key)
+                WaitIdle(F)
+            End Using
+        Finally
+            Value("DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka=@p0; DELETE FROM DOKLADY_Prijemky WHERE ID=@p0; DELETE FROM SKLAD_Produkty WHERE ID=@p1", Note, Product)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Route settings of the selected route: a confirmed limit is saved and the load reloads with
+    ''' it (12 kg against 10 kg now warns); a cancelled one changes nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub LOGIS_RouteLoad_RouteSettingsSetTheWeightLimit()
+        Dim Route = Insert("INSERT INTO DOPRAVA_CIS_SkupinyDoprav (NazevDopravy, LimitVahy) VALUES (N'Trasa Západ', 50)")
+        Dim Product = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, DINFO_Vaha) VALUES (N'FLT-7', 3)")
+        Dim Note = Insert("INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, Je_Interni, ID_Doprava) VALUES (2, @p0, 0, @p1)", Date.Today.AddHours(12), Route)
+        Insert("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_Produkt, Mnozstvi_Vydej, Cena_MJ_PoSleve) VALUES (@p0, 1, @p1, 4, 100)", Note, Product)
+        Dim SetLimit = Function(Limit As Decimal) New Action(Of Form)(Sub(Dlg) FindAll(Of NumericUpDown)(Dlg).Single().Value = Limit)
+        Try
+            Using F As New Ixleza._7.Logistics.frmRouteLoadPreview
+                F.Show()
+                Dim Grid = Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1")
+                WaitFor(Function() Grid.Enabled AndAlso RowOf(Grid, "RouteID", Route) IsNot Nothing)
+                WaitIdle(F)
+                RowOf(Grid, "RouteID", Route).Selected = True
+                Application.DoEvents()
+
+                Assert.Equal(1, AnsweringMessageBoxes(Sub() Click(F, "Nastavení trasy"), DialogResult.OK, SetLimit(10)))
+                Assert.Equal(10.0, CDbl(Value("SELECT LimitVahy FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@p0", Route)))
+                WaitFor(Function() Grid.Enabled AndAlso RowOf(Grid, "RouteID", Route) IsNot Nothing AndAlso Object.Equals(RowOf(Grid, "RouteID", Route).Cells("WeightLimit").Value, 10D))
+                Assert.Equal("APWarn", RowOf(Grid, "RouteID", Route).Cells("WeightTotal").Appearance.Key)
+
+                WaitIdle(F)
+                RowOf(Grid, "RouteID", Route).Selected = True
+                Application.DoEvents()
+                Assert.Equal(1, AnsweringMessageBoxes(Sub() Click(F, "Nastavení trasy"), DialogResult.Cancel, SetLimit(99)))
+                Assert.Equal(10.0, CDbl(Value("SELECT LimitVahy FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@p0", Route)))
+                WaitIdle(F)
+            End Using
+        Finally
+            Value("DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka=@p0; DELETE FROM DOKLADY_Prijemky WHERE ID=@p0; DELETE FROM SKLAD_Produkty WHERE ID=@p1; DELETE FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@p2", Note, Product, Route)
         End Try
     End Sub
 
@@ -194,7 +277,7 @@ Public Class LogisticsTests
                 Assert.Equal(2, Grid.Rows.Count)
             End Using
         Finally
-            Value("DELETE DOKLADY_Prijemky WHERE ID=@p0; DELETE SYSTEM_Kontakty WHERE ID IN (@p1, @p2, @p3)", Note, Alfa, Branch, Beta)
+            Value("DELETE FROM DOKLADY_Prijemky WHERE ID=@p0; DELETE FROM SYSTEM_Kontakty WHERE ID IN (@p1, @p2, @p3)", Note, Alfa, Branch, Beta)
         End Try
     End Sub
 End Class
