@@ -5,7 +5,8 @@ cd "$(dirname "$0")/.."
 bash scripts/setup.sh
 export MONO_IOMAP=all
 # The tests get a database stand-in of their own, on its own ports, loaded afresh from db/.
-export IXLEZA_SQL_PORT=14330 IXLEZA_PG_PORT=54330 IXLEZA_PG_DATA=/var/tmp/ixleza-test-pg
+export IXLEZA_SQL_PORT=${IXLEZA_TEST_SQL_PORT:-14330} IXLEZA_PG_PORT=${IXLEZA_TEST_PG_PORT:-54330}
+export IXLEZA_PG_DATA=${IXLEZA_TEST_PG_DATA:-/var/tmp/ixleza-test-pg}
 bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true
 rm -rf "$IXLEZA_PG_DATA"
 bash stubs/SqlServer/start.sh

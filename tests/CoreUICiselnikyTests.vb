@@ -6,8 +6,12 @@ Imports System.Windows.Forms
 ''' stand-in: the code lists show, a list's items show (Get_Ciselnik), an item is added, edited
 ''' and, when its new-item dialog is cancelled, deleted again (Add_Polozka).
 ''' </summary>
-<Collection("Windows")>
+<Collection("Start")>
 Public Class CoreUICiselnikyTests
+
+    Public Sub New(Fixture As StartFixture)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+    End Sub
 
     Private Shared Function Value(Sql As String, ID As Integer) As Object
         Using cn = Core.NETCore.Database.Connection
@@ -32,8 +36,6 @@ Public Class CoreUICiselnikyTests
 
     <Fact>
     Public Sub Ciselniky_ListsItemsAddEditDelete()
-        CoreUIDatabase.Connect()
-
         Using Seznam As New Core.Ciselniky.SeznamCiselniku
             Seznam.Show()
             Application.DoEvents()

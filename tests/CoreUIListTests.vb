@@ -5,11 +5,13 @@ Imports System.Windows.Forms
 ''' stand-in with the seeded code lists (db/90_seed.sql): the caption's search text and date range
 ''' change the SQL the list runs, and the grid's pager loads the next page.
 ''' </summary>
-<Collection("Windows")>
+<Collection("Start")>
 Public Class CoreUIListTests
 
+    Public Sub New(Fixture As StartFixture)
+    End Sub
+
     Private Shared Function Host(ParamArray Controls As Control()) As Form
-        CoreUIDatabase.Connect()
         Dim f As New Form With {.Width = 800, .Height = 600, .ShowInTaskbar = False}
         f.Controls.AddRange(Controls)
         f.Show()

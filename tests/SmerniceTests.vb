@@ -17,19 +17,6 @@ Public Class SmerniceTests
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
     End Sub
 
-    ''' <summary>The main window's progress bar, which no test shows.</summary>
-    Private Class NoMainForm
-        Implements Core.NETCore.UserInterface.IMainForm
-        Public Sub RaiseProgress() Implements Core.NETCore.UserInterface.IMainForm.RaiseProgress
-        End Sub
-        Public Sub RaiseProgress(Level As Core.NETCore.UserInterface.ProgressLevel) Implements Core.NETCore.UserInterface.IMainForm.RaiseProgress
-        End Sub
-        Public Sub RaiseProgress(Max As Integer, Val As Integer, Text As String) Implements Core.NETCore.UserInterface.IMainForm.RaiseProgress
-        End Sub
-        Public Sub RaiseProgress(Max As Integer, Val As Integer, Text As String, ByRef Canceled As Boolean, AllowCancel As Boolean) Implements Core.NETCore.UserInterface.IMainForm.RaiseProgress
-        End Sub
-    End Class
-
 #Region "Helpers"
     Private Shared Function Value(Sql As String, Optional ID As Integer = 0) As Object
         Using cn = Core.NETCore.Database.Connection
