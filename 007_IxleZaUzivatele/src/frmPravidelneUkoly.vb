@@ -16,6 +16,6 @@ Public Class frmPravidelneUkoly
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        AxCaption1.Caption = LocalizedString("<LS:1#>", True)
+        AxCaption1.Caption = LocalizedStringByKey("<LS:1#>")
     End Sub
 End Class

@@ -105,6 +105,10 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Enum SummaryType
         Average = 0 : Count : Formula : Maximum : Minimum : Sum : Custom
     End Enum
+    ''' <summary>What Refresh on rows does: FireInitializeRow raises InitializeRow again.</summary>
+    Public Enum RefreshRow
+        RefreshDisplay = 0 : FireInitializeRow : ReloadData : Cells
+    End Enum
 #End Region
 
 #Region "Layout"
@@ -261,6 +265,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
     Public Class GroupByBox
         Public Property Prompt As String = ""
+        Public Property ButtonConnectorColor As Color
         Public Property Hidden As Boolean = True
         Public Property Appearance As New Appearance
         Public Property BorderStyle As UIElementBorderStyle
@@ -933,6 +938,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Grid.InvalidateRow(Shown.Index)
         End Sub
         Public Sub Refresh(action As Object)
+            If TypeOf action Is RefreshRow AndAlso CType(action, RefreshRow) = RefreshRow.FireInitializeRow Then Grid.FireInitializeRow(Me)
             Refresh()
         End Sub
         Public Sub CancelUpdate()
@@ -999,6 +1005,11 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
         Public Sub Refresh(action As Object)
+            If TypeOf action Is RefreshRow AndAlso CType(action, RefreshRow) = RefreshRow.FireInitializeRow Then
+                For Each r In DataRows.ToList
+                    _grid.FireInitializeRow(r)
+                Next
+            End If
             _grid.Invalidate()
         End Sub
         Public Sub ExpandAll(recursive As Boolean)
@@ -1366,6 +1377,11 @@ Namespace Infragistics.Win.UltraWinGrid
             For Each r In Rows
                 RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, False))
             Next
+        End Sub
+
+        ''' <summary>Raises InitializeRow again for a row (Refresh with FireInitializeRow).</summary>
+        Friend Sub FireInitializeRow(r As UltraGridRow)
+            RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, True))
         End Sub
 
         ''' <summary>Shows an unbound column added by code.</summary>

@@ -1,0 +1,24 @@
+Namespace NETCore.Exporting
+''' <summary>
+''' Export seznamu (mrizky) do souboru Excel: uzivatel zvoli soubor, zapisou se viditelne sloupce
+''' a radky mrizky tak, jak je ukazuje.
+''' </summary>
+Public Class DataExporter
+
+    ''' <summary>
+    ''' Zepta se na soubor a zapise do nej mrizku (.xlsx). Zrusena volba nic nezapise.
+    ''' </summary>
+    Public Shared Sub ExportGrid(ByVal Grid As Infragistics.Win.UltraWinGrid.UltraGrid)
+        Using Dlg As New SaveFileDialog
+            Dlg.Filter = "Soubory Excel (*.xlsx)|*.xlsx"
+            Dlg.DefaultExt = "xlsx"
+            Dlg.FileName = "Export.xlsx"
+            If Dlg.ShowDialog() <> DialogResult.OK Then Exit Sub
+            Using Exporter As New Infragistics.Win.UltraWinGrid.ExcelExport.UltraGridExcelExporter
+                Exporter.Export(Grid, Dlg.FileName).Dispose()
+            End Using
+        End Using
+    End Sub
+
+End Class
+End Namespace
