@@ -1,24 +1,21 @@
-Imports Infragistics.Win.UltraWinGrid
-Imports Infragistics.Win.UltraWinGrid.ExcelExport
-
 Namespace NETCore.Exporting
 ''' <summary>
-''' Export seznamu do souboru, jak ho nabizeji seznamy v castech (tlacitko Export).
+''' Export seznamu (mrizky) do souboru Excel: uzivatel zvoli soubor, zapisou se viditelne sloupce
+''' a radky mrizky tak, jak je ukazuje.
 ''' </summary>
 Public Class DataExporter
 
     ''' <summary>
-    ''' Zepta se na nazev souboru a ulozi do nej zobrazene radky gridu jako sesit Excelu (.xlsx),
-    ''' s popisky viditelnych sloupcu v prvnim radku. Zrusena volba neulozi nic.
+    ''' Zepta se na soubor a zapise do nej mrizku (.xlsx). Zrusena volba nic nezapise.
     ''' </summary>
-    Public Shared Sub ExportGrid(ByVal Grid As UltraGrid)
+    Public Shared Sub ExportGrid(ByVal Grid As Infragistics.Win.UltraWinGrid.UltraGrid)
         Using Dlg As New SaveFileDialog
-            Dlg.Filter = "Excel (*.xlsx)|*.xlsx"
+            Dlg.Filter = "Soubory Excel (*.xlsx)|*.xlsx"
             Dlg.DefaultExt = "xlsx"
             Dlg.FileName = "Export.xlsx"
-            If Dlg.ShowDialog <> DialogResult.OK Then Return
-            Using Exporter As New UltraGridExcelExporter
-                Exporter.Export(Grid, Dlg.FileName)
+            If Dlg.ShowDialog() <> DialogResult.OK Then Exit Sub
+            Using Exporter As New Infragistics.Win.UltraWinGrid.ExcelExport.UltraGridExcelExporter
+                Exporter.Export(Grid, Dlg.FileName).Dispose()
             End Using
         End Using
     End Sub
