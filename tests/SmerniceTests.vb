@@ -28,6 +28,8 @@ Public Class SmerniceTests
         End Sub
         Public Sub RaiseProgress(Max As Integer, Val As Integer, Text As String, ByRef Canceled As Boolean, AllowCancel As Boolean) Implements Core.NETCore.UserInterface.IMainForm.RaiseProgress
         End Sub
+        Public Sub SetCursor(Cursor As Cursor) Implements Core.NETCore.UserInterface.IMainForm.SetCursor
+        End Sub
     End Class
 
 #Region "Helpers"

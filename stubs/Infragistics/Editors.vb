@@ -100,6 +100,17 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Event ValueChanged As EventHandler
         Public Event EditorButtonClick As EditorButtonEventHandler
         Public Event PropertyChanged As PropertyChangedEventHandler
+        ''' <summary>The editor is in edit mode while it has the focus.</summary>
+        Public Event AfterEnterEditMode As EventHandler
+        Public Event AfterExitEditMode As EventHandler
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            MyBase.OnEnter(e)
+            RaiseEvent AfterEnterEditMode(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            RaiseEvent AfterExitEditMode(Me, EventArgs.Empty)
+        End Sub
         Public Sub New()
             _app = New AppearanceHolder(Me)
             ButtonsRight.Owner = Me : ButtonsLeft.Owner = Me

@@ -508,6 +508,37 @@ Namespace Infragistics.Win.UltraWinToolbars
                 AddTool(k)
             Next
         End Sub
+        Public Shadows Function GetEnumerator() As ToolEnumerator
+            Return New ToolEnumerator(List.ToArray)
+        End Function
+    End Class
+    ''' <summary>Walks the tools of a collection as they stood when it was made.</summary>
+    Public Class ToolEnumerator
+        Implements IEnumerator(Of ToolBase)
+        Private ReadOnly Tools As ToolBase()
+        Private Index As Integer = -1
+        Friend Sub New(tools As ToolBase())
+            Me.Tools = tools
+        End Sub
+        Public ReadOnly Property Current As ToolBase Implements IEnumerator(Of ToolBase).Current
+            Get
+                Return Tools(Index)
+            End Get
+        End Property
+        Private ReadOnly Property CurrentObject As Object Implements IEnumerator.Current
+            Get
+                Return Current
+            End Get
+        End Property
+        Public Function MoveNext() As Boolean Implements IEnumerator.MoveNext
+            Index += 1
+            Return Index < Tools.Length
+        End Function
+        Public Sub Reset() Implements IEnumerator.Reset
+            Index = -1
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 #End Region
 

@@ -9,5 +9,7 @@ Public Interface IMainForm
     ''' <summary>Zobrazi prubeh Val z Max s textem.</summary>
     Sub RaiseProgress(ByVal Max As Integer, ByVal Val As Integer, ByVal Text As String)
     Sub RaiseProgress(ByVal Max As Integer, ByVal Val As Integer, ByVal Text As String, ByRef Canceled As Boolean, ByVal AllowCancel As Boolean)
+    ''' <summary>Nastavi kurzor hlavniho okna (cekani pri nacitani).</summary>
+    Sub SetCursor(ByVal Cursor As Cursor)
 End Interface
 End Namespace

@@ -1,0 +1,106 @@
+Namespace NETCore.UserInterface
+''' <summary>
+''' Okna s prubehem dlouhych uloh: jedna uloha (TaskShow/TaskHide) nebo vice uloh s prubehem
+''' kazde z nich (MultitaskShow, Multitask, MultitaskHide).
+''' </summary>
+Public Class UI
+    Private Shared iTask As TaskForm
+    Private Shared iMultitask As MultitaskForm
+
+    ''' <summary>Zobrazi okno ulohy s nadpisem, textem a poznamkou.</summary>
+    Public Shared Sub TaskShow(ByVal Owner As Control, ByVal Caption As String, ByVal Text As String, Optional ByVal Note As String = "")
+        If iTask Is Nothing OrElse iTask.IsDisposed Then iTask = New TaskForm
+        iTask.SetTexts(Caption, Text, Note)
+        If Not iTask.Visible Then iTask.Show(If(Owner Is Nothing, Nothing, Owner.FindForm))
+        Application.DoEvents()
+    End Sub
+
+    Public Shared Sub TaskHide()
+        If iTask IsNot Nothing AndAlso Not iTask.IsDisposed Then iTask.Close()
+        iTask = Nothing
+    End Sub
+
+    ''' <summary>Zobrazi okno s prubehy uloh; Modal = okno zustava nad ostatnimi.</summary>
+    Public Shared Sub MultitaskShow(ByVal Owner As Control, ByVal Modal As Boolean)
+        If iMultitask Is Nothing OrElse iMultitask.IsDisposed Then iMultitask = New MultitaskForm
+        iMultitask.TopMost = Modal
+        If Not iMultitask.Visible Then iMultitask.Show(If(Owner Is Nothing, Nothing, Owner.FindForm))
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Zmeni nadpis, text a poznamku okna s prubehy.</summary>
+    Public Shared Sub MultitaskChange(ByVal Caption As String, ByVal Text As String, Optional ByVal Note As String = "")
+        Multitask.SetTexts(Caption, Text, Note)
+    End Sub
+
+    ''' <summary>Okno s prubehy uloh (zalozi se, kdyz neni zobrazeno).</summary>
+    Public Shared ReadOnly Property Multitask As MultitaskForm
+        Get
+            If iMultitask Is Nothing OrElse iMultitask.IsDisposed Then iMultitask = New MultitaskForm
+            Return iMultitask
+        End Get
+    End Property
+
+    Public Shared Sub MultitaskHide()
+        If iMultitask IsNot Nothing AndAlso Not iMultitask.IsDisposed Then iMultitask.Close()
+        iMultitask = Nothing
+    End Sub
+
+    ''' <summary>Okno jedne ulohy.</summary>
+    Public Class TaskForm
+        Inherits Form
+        Protected ReadOnly LblText As New Label With {.Dock = DockStyle.Top, .Height = 40}
+        Protected ReadOnly LblNote As New Label With {.Dock = DockStyle.Top, .Height = 40}
+
+        Public Sub New()
+            FormBorderStyle = FormBorderStyle.FixedToolWindow
+            StartPosition = FormStartPosition.CenterScreen
+            ShowInTaskbar = False
+            Size = New Size(400, 140)
+            Controls.Add(LblNote)
+            Controls.Add(LblText)
+        End Sub
+
+        Public Sub SetTexts(ByVal Caption As String, ByVal Text As String, ByVal Note As String)
+            Me.Text = Caption
+            LblText.Text = Text
+            LblNote.Text = Note
+        End Sub
+    End Class
+
+    ''' <summary>Okno uloh, kazda s vlastnim prubehem (klic ulohy).</summary>
+    Public Class MultitaskForm
+        Inherits TaskForm
+        Private ReadOnly Tasks As New Dictionary(Of String, ProgressBar)
+        Private ReadOnly List As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown, .AutoScroll = True}
+
+        Public Sub New()
+            Size = New Size(400, 300)
+            Controls.Add(List)
+            List.BringToFront()
+        End Sub
+
+        ''' <summary>Prida ulohu s klicem Key; text a poznamka se ukazi nad jejim prubehem.</summary>
+        Public Sub Add(ByVal Key As String, ByVal Text As String, ByVal Note As String)
+            If Tasks.ContainsKey(Key) Then Return
+            List.Controls.Add(New Label With {.Text = Text & Note, .AutoSize = True})
+            Dim Bar As New ProgressBar With {.Width = 360, .Minimum = 0, .Maximum = 100}
+            List.Controls.Add(Bar)
+            Tasks.Add(Key, Bar)
+            Application.DoEvents()
+        End Sub
+
+        ''' <summary>Prubeh ulohy Key v procentech (0 az 100).</summary>
+        Public Property TaskProgressValue(ByVal Key As String) As Integer
+            Get
+                Return If(Tasks.ContainsKey(Key), Tasks(Key).Value, 0)
+            End Get
+            Set(ByVal value As Integer)
+                If Not Tasks.ContainsKey(Key) Then Return
+                Tasks(Key).Value = Math.Max(0, Math.Min(100, value))
+                Application.DoEvents()
+            End Set
+        End Property
+    End Class
+End Class
+End Namespace

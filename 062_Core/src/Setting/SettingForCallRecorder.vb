@@ -1,0 +1,35 @@
+Namespace Setting
+''' <summary>
+''' Nastaveni zaznamniku hovoru (sekce CR_CallRecorder): SQL server s ulozistem nahravek
+''' (databaze sn_data, tabulka AudioRecords_Files). Radky Z_SYSTEM_GLOBAL_SETTING 100001001 az 100001003.
+''' </summary>
+Public Class SettingForCallRecorder
+    Public Shared ReadOnly Property CallRecorderSQLStoreServerIPAdress() As String
+        Get
+            Return Value(100001001)
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property CallRecorderSQLStoreUser() As String
+        Get
+            Return Value(100001002)
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property CallRecorderSQLStorePassword() As String
+        Get
+            Return Value(100001003)
+        End Get
+    End Property
+
+    Private Shared Function Value(ByVal SetID As Integer) As String
+        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@ID", SetID)
+            Return Trim(Cmd.ExecuteScalar & "")
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
+End Class
+End Namespace

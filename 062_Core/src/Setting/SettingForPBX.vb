@@ -1,0 +1,21 @@
+Namespace Setting
+''' <summary>
+''' Nastaveni telefonni ustredny (sekce HW_PBX), radek Z_SYSTEM_GLOBAL_SETTING 200002001.
+''' </summary>
+Public Class SettingForPBX
+    ''' <summary>
+    ''' Pouzite rozhrani ustredny; chybejici radek nebo NULL = zadna ustredna.
+    ''' </summary>
+    Public Shared ReadOnly Property UsedPBXInterfaceType() As NETCore.Hardware.PBX.PBXInterfaceType
+        Get
+            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@ID", 200002001)
+                Return CInt(Val(Cmd.ExecuteScalar & ""))
+            Finally
+                NETCore.Database.Close(Cmd)
+            End Try
+        End Get
+    End Property
+End Class
+End Namespace
