@@ -175,7 +175,9 @@ Public Class LogisticsTests
                 WaitIdle(F)
             End Using
         Finally
-            Value("DELETE FROM OBJEDNAVKY_Polozky_Release; DELETE FROM OBJEDNAVKY_Polozky; DELETE FROM OBJEDNAVKY; DELETE FROM SKLAD_Karty; DELETE FROM DOKLADY_Polozky; DELETE FROM DOKLADY_Prijemky; DELETE FROM SKLAD_Produkty; DELETE FROM SYSTEM_Kontakty; DELETE FROM DOPRAVA_CIS_SkupinyDoprav")
+            Value("DELETE FROM OBJEDNAVKY_Polozky_Release WHERE IDPolozka IN (SELECT ID FROM OBJEDNAVKY_Polozky WHERE ID_Produkt=@p0); DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Produkt=@p0; DELETE FROM OBJEDNAVKY WHERE ID_Kontakt=@p1; " &
+                  "DELETE FROM SKLAD_Karty WHERE ID_Produkt=@p0; DELETE FROM DOKLADY_Polozky WHERE ID_Produkt=@p0; DELETE FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@p1; " &
+                  "DELETE FROM SKLAD_Produkty WHERE ID IN (@p0, @p2); DELETE FROM SYSTEM_Kontakty WHERE ID=@p1; DELETE FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID IN (@p3, @p4)", Product, Partner, Group, Route, NorthRoute)
         End Try
     End Sub
 

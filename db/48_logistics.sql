@@ -2,10 +2,9 @@
 -- notes and of open customer orders with the weight limit per route; LOGIS_RoutePlan: head
 -- offices and their branches) and that Core's Partner.Delete, AutoFinisher and Dopravy use.
 
--- Partners (contacts): head offices, branches (Je_Provozovna=1 under ID_Centraly), recipients.
-CREATE TABLE SYSTEM_Kontakty (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    NazevFirmy nvarchar(255) NULL,
+-- Partners (contacts), created by 47_callrecords.sql with the view V_KONTAKTY_NAZEV: the
+-- columns of head offices, branches (Je_Provozovna=1 under ID_Centraly) and recipients.
+ALTER TABLE SYSTEM_Kontakty ADD
     ZaraditJako nvarchar(100) NULL,
     TypKontaktu int NULL,
     ID_Status int NULL,
@@ -30,12 +29,6 @@ CREATE TABLE SYSTEM_Kontakty (
     JeDodavatel_Zkratka nvarchar(20) NULL,
     GPSLon float NULL,
     GPSLat float NULL
-)
-GO
-
--- Display name of a contact.
-CREATE VIEW v_KONTAKTY_Nazev AS
-SELECT ID, isnull(NazevFirmy, '') AS Nazev FROM SYSTEM_Kontakty
 GO
 
 -- Routes (skupiny doprav) with their weight limit in kg.
