@@ -174,7 +174,7 @@ Public Class Tisk_Smernice
         Try
             ' Applies the saved copies, printer, quality and paper source of the chosen form. Any
             ' error is swallowed, so the controls keep their current values.
-            Dim DocSet As Core.Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
+            Dim DocSet As Core.[Shared].Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
             nm_Kopie.Value = DocSet.Copies
 
             Call Set_Printer(DocSet.Printer)
@@ -224,7 +224,7 @@ Public Class Tisk_Smernice
             i_ID_Kontakt = Val(rs.Fields("ID_Kontakt").Value & "")
 
             ' Rounded to hundredths with the Matematicky style, for example 12.3456 becomes 12.35.
-            i_DokladCastka = Core.Utils.UtilsNumeric.Round(cSysnum(rs.Fields("Castka").Value & ""), RoundStyle.Matematicky, RoundType.Setiny).Cislo_Zaokrouhlene
+            i_DokladCastka = Core.Utils.UtilsNumeric.Round(Database.cSysnum(rs.Fields("Castka").Value & ""), RoundStyle.Matematicky, RoundType.Setiny).Cislo_Zaokrouhlene
             i_DokladCislo = Trim(rs.Fields("Cislo").Value & "")
         End If
         rs.Close()

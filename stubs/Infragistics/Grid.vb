@@ -380,6 +380,8 @@ Namespace Infragistics.Win.UltraWinGrid
 #Region "Bands and columns"
     Public Class UltraGridBand
         Public Property AutoPreviewMaxLines As Integer
+        Public Property AutoPreviewEnabled As Boolean
+        Public Property AutoPreviewField As String = ""
         Public Property Indentation As Integer
         Public Property IndentationGroupByRow As Integer
         Public Property IndentationGroupByRowExpansionIndicator As Integer
@@ -513,6 +515,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property CellDisplayStyle As CellDisplayStyle
         Public Property DefaultCellValue As String
         Public Property LockedWidth As Boolean
+        Public Property ProportionalResize As Boolean
         Public Sub New(key As String)
             Me.Key = key
             Header = New ColumnHeader With {.Column_ = Me}
@@ -873,6 +876,9 @@ Namespace Infragistics.Win.UltraWinGrid
             End Set
         End Property
         Public Property Expanded As Boolean
+        Public Sub ExpandAll()
+            Expanded = True
+        End Sub
         Public Property Tag As Object
             Get
                 Return Shown.Tag

@@ -12,6 +12,15 @@ Namespace Infragistics.Win
         [Default] = 0
         Margin
     End Enum
+    Public Enum ToolTipImage
+        [Default] = 0 : None : Info : Warning : [Error] : Custom
+    End Enum
+    Public Enum ToolTipTextStyle
+        [Default] = 0 : Raw : Formatted
+    End Enum
+    Public Enum ToolTipDisplayStyle
+        [Default] = 0 : Standard : BalloonTip : Office2007 : Office : WindowsVista
+    End Enum
 End Namespace
 
 Namespace Infragistics.Win.UltraWinGrid

@@ -1,6 +1,6 @@
 ' Stand-in for the smaller Infragistics namespaces the project's files call: UltraWinTabbedMdi,
 ' UltraWinTree, UltraWinListView, UltraWinExplorerBar, UltraWinDock, UltraWinProgressBar,
-' UltraActivityIndicator, AppStyling and UltraWinDataSource. Each control is the like Windows
+' UltraActivityIndicator, AppStyling, UltraWinDataSource and UltraWinToolTip. Each control is the like Windows
 ' Forms control and shows its items.
 Imports System.ComponentModel
 
@@ -876,5 +876,61 @@ Namespace Infragistics.Win.UltraWinDataSource
         Private Function GetList() As IList Implements IListSource.GetList
             Return CType(Table.DefaultView, IList)
         End Function
+    End Class
+End Namespace
+
+Namespace Infragistics.Win.UltraWinToolTip
+    Public Class UltraToolTipInfo
+        Public Property ToolTipText As String = ""
+        Public Property ToolTipTitle As String = ""
+        Public Property ToolTipImage As ToolTipImage
+        Public Property ToolTipTextStyle As ToolTipTextStyle
+        Public Property Enabled As DefaultableBoolean
+        Public Sub New()
+        End Sub
+        Public Sub New(toolTipText As String, toolTipImage As ToolTipImage, toolTipTitle As String, enabled As DefaultableBoolean)
+            Me.ToolTipText = toolTipText : Me.ToolTipImage = toolTipImage
+            Me.ToolTipTitle = toolTipTitle : Me.Enabled = enabled
+        End Sub
+    End Class
+
+    ''' <summary>Shows each control's tip (title and text) through a Windows Forms ToolTip.</summary>
+    Public Class UltraToolTipManager
+        Inherits Component
+        Private ReadOnly _tip As New ToolTip
+        Private ReadOnly _infos As New Dictionary(Of Control, UltraToolTipInfo)
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container?.Add(Me)
+        End Sub
+        Public Property ContainingControl As ContainerControl
+        Public Property DisplayStyle As ToolTipDisplayStyle
+        Public Property ToolTipTextStyle As ToolTipTextStyle
+        Public Property InitialDelay As Integer
+            Get
+                Return _tip.InitialDelay
+            End Get
+            Set(value As Integer)
+                _tip.InitialDelay = value
+            End Set
+        End Property
+        Public Property AutoPopDelay As Integer
+            Get
+                Return _tip.AutoPopDelay
+            End Get
+            Set(value As Integer)
+                _tip.AutoPopDelay = value
+            End Set
+        End Property
+        Public Sub SetUltraToolTip(control As Control, info As UltraToolTipInfo)
+            _infos(control) = info
+            _tip.SetToolTip(control, If(info Is Nothing OrElse info.Enabled = DefaultableBoolean.False, Nothing, info.ToolTipText))
+            _tip.ToolTipTitle = If(info Is Nothing, "", info.ToolTipTitle)
+        End Sub
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then _tip.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
     End Class
 End Namespace

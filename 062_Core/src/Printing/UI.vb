@@ -1,0 +1,113 @@
+Imports Core.Enums
+Imports Core.Printing.Enums
+Imports Infragistics.Win.UltraWinEditors
+
+Namespace Printing
+''' <summary>
+''' Plneni vyberu tiskovych dialogu: tiskopisy, tiskarny, kvalita a zdroj papiru.
+''' </summary>
+Public Module UI
+
+    ''' <summary>
+    ''' Naplni seznam tiskopisy skupiny ID_Skupina z PRINT_Report (po SortIndex). AddGlobal prida
+    ''' na zacatek polozku -1 &lt;Globální nastavení&gt;. Vybere tiskopis Selected; kdyz neni v
+    ''' seznamu, vybere se s SelectFirst prvni polozka.
+    ''' </summary>
+    Public Sub GetList_AvailableDocs(ByVal ID_Skupina As Integer, ByVal Combo As UltraComboEditor, ByVal Selected As Integer, Optional ByVal AddGlobal As Boolean = False, Optional ByVal SelectFirst As Boolean = True)
+        Combo.Items.Clear()
+        If AddGlobal Then Combo.Items.Add(-1, "<Globální nastavení>")
+        Dim cm As New SqlCommand("SELECT ID, Nazev FROM PRINT_Report with (nolock) WHERE ID_Skupina=@ID_Skupina ORDER BY SortIndex, ID", Global.Core.NETCore.Database.Connection)
+        cm.Parameters.AddWithValue("@ID_Skupina", ID_Skupina)
+        Dim rd As SqlDataReader = cm.ExecuteReader()
+        Try
+            While rd.Read
+                Combo.Items.Add(CInt(rd("ID")), Trim(rd("Nazev") & ""))
+            End While
+        Finally
+            Global.Core.NETCore.Database.Close(rd, cm)
+        End Try
+        SelectByValue(Combo, Selected, SelectFirst)
+    End Sub
+
+    ''' <summary>
+    ''' Naplni seznam tiskarnami nainstalovanymi v systemu (hodnota i text je jmeno tiskarny) a
+    ''' vybere Selected, jinak vychozi tiskarnu systemu. S tiskovym serverem (UseTCPServer
+    ''' PouzivatPServera ...) je na zacatku polozka serveru.
+    ''' </summary>
+    Public Sub GetList_Printers(ByVal Combo As UltraComboEditor, Optional ByVal Selected As String = "", Optional ByVal UseTCPServer As PrinterUseTCPServer = PrinterUseTCPServer.Default)
+        Combo.Items.Clear()
+        If UseTCPServer = PrinterUseTCPServer.PouzivatPServera OrElse UseTCPServer = PrinterUseTCPServer.PouzivatPSAuzivatelePotvrdit Then
+            Combo.Items.Add(PrintServerName, PrintServerName)
+        End If
+        Dim Installed As New List(Of String)
+        Try
+            For Each p As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
+                Installed.Add(p)
+            Next
+        Catch ex As Exception
+            ' Bez tiskoveho systemu zustane seznam bez tiskaren.
+        End Try
+        For Each p As String In Installed
+            Combo.Items.Add(p, p)
+        Next
+        If Trim(Selected & "").Length = 0 AndAlso Installed.Count > 0 Then
+            Try
+                Selected = New System.Drawing.Printing.PrinterSettings().PrinterName
+            Catch ex As Exception
+            End Try
+        End If
+        SelectByValue(Combo, Selected, True)
+    End Sub
+
+    ''' <summary>
+    ''' Jmeno polozky tiskoveho serveru v seznamu tiskaren.
+    ''' </summary>
+    Public Const PrintServerName As String = "<Tiskový server>"
+
+    ''' <summary>
+    ''' Naplni seznam kvalitami tisku a vybere Selected.
+    ''' </summary>
+    Public Sub GetList_Quality(ByVal Combo As UltraComboEditor, ByVal Selected As Quality)
+        FillEnum(Combo, GetType(Quality), CInt(Selected))
+    End Sub
+
+    ''' <summary>
+    ''' Naplni seznam zdroji papiru a vybere Selected.
+    ''' </summary>
+    Public Sub GetList_PaperSource(ByVal Combo As UltraComboEditor, ByVal Selected As PrintPaperSource)
+        FillEnum(Combo, GetType(PrintPaperSource), CInt(Selected))
+    End Sub
+
+    ''' <summary>
+    ''' Nastaveni tiskopisu (tiskarna, kopie, kvalita, zdroj papiru) upravuje sprava tiskovych
+    ''' sestav, ktera v teto instalaci neni.
+    ''' </summary>
+    Public Sub EditReportSeting(ByVal IDReport As Integer)
+        Throw New NotSupportedException("Nastavení tiskopisu " & IDReport & " upravuje správa tiskových sestav, která zde není.")
+    End Sub
+
+    Private Sub FillEnum(ByVal Combo As UltraComboEditor, ByVal EnumType As Type, ByVal Selected As Integer)
+        Combo.Items.Clear()
+        ' Vice jmen se stejnou hodnotou da jednu polozku (prvni jmeno).
+        Dim Seen As New List(Of Integer)
+        For Each Name As String In [Enum].GetNames(EnumType)
+            Dim v As Integer = CInt([Enum].Parse(EnumType, Name))
+            If Seen.Contains(v) Then Continue For
+            Seen.Add(v)
+            Combo.Items.Add(v, Replace(Name, "_", " "))
+        Next
+        SelectByValue(Combo, Selected, True)
+    End Sub
+
+    Private Sub SelectByValue(ByVal Combo As UltraComboEditor, ByVal Value As Object, ByVal SelectFirst As Boolean)
+        For i As Integer = 0 To Combo.Items.Count - 1
+            If CStr(Combo.Items(i).DataValue) = CStr(Value) Then
+                Combo.SelectedIndex = i
+                Exit Sub
+            End If
+        Next
+        If SelectFirst AndAlso Combo.Items.Count > 0 Then Combo.SelectedIndex = 0
+    End Sub
+
+End Module
+End Namespace

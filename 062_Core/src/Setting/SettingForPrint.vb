@@ -1,0 +1,34 @@
+Imports Core.[Shared].Setting.Structures
+
+Namespace Setting
+''' <summary>
+''' Nastaveni tisku. DocumentSetting cte nastaveni tiskopisu z jeho radku v PRINT_Report.
+''' </summary>
+Public Class SettingForPrint
+
+    ''' <summary>
+    ''' Tiskarna, pocet kopii, kvalita a zdroj papiru tiskopisu IDReport. Bez radku vraci prazdne
+    ''' nastaveni (Copies 0).
+    ''' </summary>
+    Public Shared Function DocumentSetting(ByVal IDReport As Integer) As PrintDocumentSetting
+        Dim Result As New PrintDocumentSetting
+        Dim cm As New SqlCommand("SELECT ID_Skupina, Nazev, Default_Printer, Copies, Quality, PaperSource FROM PRINT_Report with (nolock) WHERE ID=@ID", Global.Core.NETCore.Database.Connection)
+        cm.Parameters.AddWithValue("@ID", IDReport)
+        Dim rd As SqlDataReader = cm.ExecuteReader()
+        Try
+            If rd.Read Then
+                Result.ID_Skupina = CInt(Val(rd("ID_Skupina") & ""))
+                Result.DocName = Trim(rd("Nazev") & "")
+                Result.Printer = Trim(rd("Default_Printer") & "")
+                Result.Copies = CInt(Val(rd("Copies") & ""))
+                Result.Quality = Trim(rd("Quality") & "")
+                Result.PaperSource = Trim(rd("PaperSource") & "")
+            End If
+        Finally
+            Global.Core.NETCore.Database.Close(rd, cm)
+        End Try
+        Return Result
+    End Function
+
+End Class
+End Namespace

@@ -1,0 +1,48 @@
+Imports Core.Utils.Enums
+
+Namespace Utils
+''' <summary>
+''' Ciselne pomucky: zaokrouhleni.
+''' </summary>
+Public Class UtilsNumeric
+
+    Public Structure RoundResult
+        Public Cislo_Zaokrouhlene As Double
+    End Structure
+
+    ''' <summary>
+    ''' Zaokrouhli Cislo. Volajici davaji zpusob (matematicky, nahoru, dolu, bankovni) a rad
+    ''' (setiny, jednotky, stovky ...) v libovolnem z obou parametru: hodnota 100 + n je rad
+    ''' (n desetinnych mist), hodnota 1 az 9 zpusob. Zadny rad znamena setiny, zadny zpusob
+    ''' matematicky; None v obou necha cislo, jak je.
+    ''' </summary>
+    Public Shared Function Round(ByVal Cislo As Double, ByVal Style As RoundStyle, ByVal Type As RoundType) As RoundResult
+        Dim Result As RoundResult
+        Result.Cislo_Zaokrouhlene = Cislo
+        Dim a As Integer = CInt(Style), b As Integer = CInt(Type)
+        If a = 0 AndAlso b = 0 Then Return Result
+
+        Dim Mista As Integer = 2
+        Dim Zpusob As Integer = 1
+        For Each v As Integer In New Integer() {a, b}
+            If v >= 90 Then
+                Mista = v - 100
+            ElseIf v > 0 Then
+                Zpusob = v
+            End If
+        Next
+
+        Dim Rad As Decimal = CDec(10 ^ Mista)
+        Dim x As Decimal = CDec(Cislo) * Rad
+        Select Case Zpusob
+            Case 2 : x = If(x >= 0, Decimal.Ceiling(x), Decimal.Floor(x))
+            Case 3 : x = Decimal.Truncate(x)
+            Case 4 : x = Decimal.Round(x, MidpointRounding.ToEven)
+            Case Else : x = Decimal.Round(x, MidpointRounding.AwayFromZero)
+        End Select
+        Result.Cislo_Zaokrouhlene = CDbl(x / Rad)
+        Return Result
+    End Function
+
+End Class
+End Namespace
