@@ -253,6 +253,12 @@ Namespace Infragistics.Win.UltraWinTabControl
     ''' <summary>Tab control: a TabControl whose pages follow the Tabs collection.</summary>
     Public Class UltraTabControlBase
         Inherits TabControl
+        Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Private _syncing As Boolean
         Private _previous As UltraTab
         Public Event SelectedTabChanged As EventHandler(Of SelectedTabChangedEventArgs)
