@@ -41,8 +41,9 @@ Public Class Tisk_Smernice
         GetList_AvailableDocs(PrintGroup, CboDokument, -1, False, True)
 
         Try
-            Nacti_cboTiskPodle()
+            ' The classes first: choosing the print mode selects the first class.
             Nacti_cboSmernice()
+            Nacti_cboTiskPodle()
         Catch Err
             Call MsgboxTranslated("Chyba nacitani comboboxu: " & Err.ToString, MsgBoxStyle.OkOnly, Nothing, "")
         End Try

@@ -1317,8 +1317,9 @@ Namespace Infragistics.Win.UltraWinGrid
             Try
                 _rowMap.Clear()
                 MyBase.DataSource = Nothing
-                MyBase.DataMember = If(dataMember, "")
+                ' Under Mono a grid on a shown form drops a DataMember set before its DataSource.
                 MyBase.DataSource = dataSource
+                MyBase.DataMember = If(dataMember, "")
             Finally
                 _binding = False
             End Try

@@ -30,15 +30,15 @@ Public Module UI
     End Sub
 
     ''' <summary>
-    ''' Naplni seznam tiskarnami nainstalovanymi v systemu (hodnota i text je jmeno tiskarny) a
-    ''' vybere Selected, jinak vychozi tiskarnu systemu. S tiskovym serverem (UseTCPServer
-    ''' PouzivatPServera ...) je na zacatku polozka serveru.
+    ''' Naplni seznam tiskarnami: na zacatku tiskovy server (jeho vychozi tiskarna; Print
+    ''' posila ulohy do jeho fronty), pak tiskarny nainstalovane v systemu (hodnota i text je
+    ''' jmeno tiskarny). Vybere Selected, jinak vychozi tiskarnu systemu, jinak server.
+    ''' S NEtisknout zustane seznam prazdny.
     ''' </summary>
     Public Sub GetList_Printers(ByVal Combo As UltraComboEditor, Optional ByVal Selected As String = "", Optional ByVal UseTCPServer As PrinterUseTCPServer = PrinterUseTCPServer.Default)
         Combo.Items.Clear()
-        If UseTCPServer = PrinterUseTCPServer.PouzivatPServera OrElse UseTCPServer = PrinterUseTCPServer.PouzivatPSAuzivatelePotvrdit Then
-            Combo.Items.Add(PrintServerName, PrintServerName)
-        End If
+        If UseTCPServer = PrinterUseTCPServer.NEtisknout Then Exit Sub
+        Combo.Items.Add(PrintServerName, PrintServerName)
         Dim Installed As New List(Of String)
         Try
             For Each p As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
