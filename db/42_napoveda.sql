@@ -1,18 +1,10 @@
 -- 018 IxleZaNapoveda: directives (směrnice) in four layers, their classes, and what its print
 -- dialog (Tisk_Smernice) and Core.Printing read and write.
 
--- Directives: layer 1 are classes (frmAddRoot), layers 2 to 4 directives under a parent of the
--- layer above (FrmAddSmernice). Database.NewID inserts a row holding only ID, so the rest is NULL.
-CREATE TABLE SMERNICE (
-    ID int NOT NULL PRIMARY KEY,
-    ID_Parent int NULL,
-    ID_Vrstva int NULL,
-    Kod nvarchar(50) NULL,
-    Nazev nvarchar(255) NULL,
-    Text nvarchar(max) NULL,
-    Datum datetime NULL,
-    Je_Zruseno int NULL
-);
+-- Directives (SMERNICE, db/41_smernice.sql) as 018 keeps them: in four layers, layer 1 the
+-- classes (frmAddRoot), layers 2 to 4 directives under a parent of the layer above
+-- (FrmAddSmernice). Database.NewID inserts an empty row, so these columns start NULL.
+ALTER TABLE SMERNICE ADD ID_Parent int NULL, ID_Vrstva int NULL, Kod nvarchar(50) NULL, Text nvarchar(max) NULL, Datum datetime NULL, Je_Zruseno int NULL;
 
 -- Classes of directives that a layer-1 directive is listed under (FrmAddSmernice, layer 1).
 CREATE TABLE std_TridySmernic (

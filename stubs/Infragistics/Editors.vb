@@ -100,6 +100,17 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Event ValueChanged As EventHandler
         Public Event EditorButtonClick As EditorButtonEventHandler
         Public Event PropertyChanged As PropertyChangedEventHandler
+        ''' <summary>The editor is in edit mode while it has the focus.</summary>
+        Public Event AfterEnterEditMode As EventHandler
+        Public Event AfterExitEditMode As EventHandler
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            MyBase.OnEnter(e)
+            RaiseEvent AfterEnterEditMode(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            RaiseEvent AfterExitEditMode(Me, EventArgs.Empty)
+        End Sub
         Public Sub New()
             _app = New AppearanceHolder(Me)
             ButtonsRight.Owner = Me : ButtonsLeft.Owner = Me
@@ -146,8 +157,12 @@ Namespace Infragistics.Win.UltraWinEditors
             End Get
         End Property
         Public Property SelectedText2 As String
+        Private _lastValue As String = ""
+        ''' <summary>ValueChanged comes only when the text differs (Mono raises TextChanged for an equal text too).</summary>
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
+            If String.Equals(_lastValue, Text, StringComparison.Ordinal) Then Return
+            _lastValue = Text
             RaiseEvent ValueChanged(Me, e)
         End Sub
         Public Sub OnEditorButtonClick(button As EditorButton)
@@ -638,6 +653,21 @@ Namespace Infragistics.Win.UltraWinEditors
                 MyBase.Image = TryCast(value, Image)
             End Set
         End Property
+    End Class
+
+    ''' <summary>A combo of the installed font family names.</summary>
+    Public Class UltraFontNameEditor
+        Inherits ComboBox
+        Implements System.ComponentModel.ISupportInitialize
+        Public Sub New()
+            For Each f In FontFamily.Families
+                Items.Add(f.Name)
+            Next
+        End Sub
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
     End Class
 
 End Namespace

@@ -105,6 +105,10 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Enum SummaryType
         Average = 0 : Count : Formula : Maximum : Minimum : Sum : Custom
     End Enum
+    ''' <summary>What Refresh on rows does: FireInitializeRow raises InitializeRow again.</summary>
+    Public Enum RefreshRow
+        RefreshDisplay = 0 : FireInitializeRow : ReloadData : Cells
+    End Enum
 #End Region
 
 #Region "Layout"
@@ -261,6 +265,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
     Public Class GroupByBox
         Public Property Prompt As String = ""
+        Public Property ButtonConnectorColor As Color
         Public Property Hidden As Boolean = True
         Public Property Appearance As New Appearance
         Public Property BorderStyle As UIElementBorderStyle
@@ -290,6 +295,7 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Public ReadOnly Property Override As UltraGridOverride
         Public ReadOnly Property GroupByBox As New GroupByBox
+        Public ReadOnly Property Appearances As New AppearancesCollection
         Public ReadOnly Property UIElement As UltraGridUIElement
         Public ReadOnly Property ValueLists As New ValueListsCollection
         Public ReadOnly Property Grid2 As UltraGrid
@@ -390,6 +396,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub New(key As String, parentIndex As Integer)
             Me.Key = key : ParentIndex = parentIndex
             Columns = New ColumnsCollection(Me)
+            SortedColumns = New SortedColumnsCollection(Me)
         End Sub
         Public Property Key As String
         Public Property Index As Integer
@@ -405,7 +412,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property ColHeadersVisible As Boolean = True
         Public Property CardView As Boolean
         Public Property Header As New BandHeader
-        Public ReadOnly Property SortedColumns As New List(Of UltraGridColumn)
+        Public ReadOnly Property SortedColumns As SortedColumnsCollection
         Public ReadOnly Property Summaries As New List(Of Object)
         Public ReadOnly Property Layout2 As UltraGridLayout
             Get
@@ -420,6 +427,34 @@ Namespace Infragistics.Win.UltraWinGrid
             End If
         End Sub
     End Class
+    ''' <summary>The band's sort columns; adding by key sorts the bound rows (grouping shows as the sort).</summary>
+    Public Class SortedColumnsCollection
+        Inherits List(Of UltraGridColumn)
+        Private ReadOnly _band As UltraGridBand
+        Friend Sub New(band As UltraGridBand)
+            _band = band
+        End Sub
+        Public Overloads Function Add(key As String, descending As Boolean, groupBy As Boolean) As UltraGridColumn
+            If Not _band.Columns.Exists(key) Then _band.Columns.Add(New UltraGridColumn(key))
+            Dim col = _band.Columns(key)
+            col.SortIndicator = If(descending, SortIndicator.Descending, SortIndicator.Ascending)
+            If Not Contains(col) Then MyBase.Add(col)
+            ApplySort()
+            Return col
+        End Function
+        Public Shadows Sub Clear()
+            MyBase.Clear()
+            ApplySort()
+        End Sub
+        Private Sub ApplySort()
+            If _band.Layout Is Nothing Then Return
+            Dim dv = _band.Layout.Grid.BoundView
+            If dv Is Nothing Then Return
+            Dim keys = Me.Where(Function(c) dv.Table.Columns.Contains(c.Key)).Select(Function(c) "[" & c.Key & "]" & If(c.SortIndicator = SortIndicator.Descending, " DESC", ""))
+            dv.Sort = String.Join(",", keys)
+        End Sub
+    End Class
+
     Public Class BandHeader
         Public Property Caption As String = ""
         Public Property Appearance As New Appearance
@@ -939,6 +974,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Grid.InvalidateRow(Shown.Index)
         End Sub
         Public Sub Refresh(action As Object)
+            If TypeOf action Is RefreshRow AndAlso CType(action, RefreshRow) = RefreshRow.FireInitializeRow Then Grid.FireInitializeRow(Me)
             Refresh()
         End Sub
         Public Sub CancelUpdate()
@@ -1005,6 +1041,11 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
         Public Sub Refresh(action As Object)
+            If TypeOf action Is RefreshRow AndAlso CType(action, RefreshRow) = RefreshRow.FireInitializeRow Then
+                For Each r In DataRows.ToList
+                    _grid.FireInitializeRow(r)
+                Next
+            End If
             _grid.Invalidate()
         End Sub
         Public Sub ExpandAll(recursive As Boolean)
@@ -1372,6 +1413,11 @@ Namespace Infragistics.Win.UltraWinGrid
             For Each r In Rows
                 RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, False))
             Next
+        End Sub
+
+        ''' <summary>Raises InitializeRow again for a row (Refresh with FireInitializeRow).</summary>
+        Friend Sub FireInitializeRow(r As UltraGridRow)
+            RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, True))
         End Sub
 
         ''' <summary>Shows an unbound column added by code.</summary>

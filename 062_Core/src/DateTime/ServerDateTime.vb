@@ -1,19 +1,20 @@
 Namespace DateTime
 ''' <summary>
-''' Datum a cas databazoveho serveru (ne pocitace, na kterem program bezi).
+''' Datum a cas podle databazoveho serveru (ne podle hodin pocitace, na kterem aplikace bezi).
 ''' </summary>
 Public Class ServerDateTime
 
     ''' <summary>
-    ''' Dnesni datum serveru (bez casu).
+    ''' Aktualni datum a cas serveru (getdate()).
     ''' </summary>
     Public Shared ReadOnly Property ServerDate As Date
         Get
-            Dim cm As New SqlCommand("SELECT GETDATE()", Global.Core.NETCore.Database.Connection)
+            Dim cm As SqlCommand = Nothing
             Try
-                Return CDate(cm.ExecuteScalar()).Date
+                cm = New SqlCommand("SELECT getdate()", Core.NETCore.Database.Connection)
+                Return CDate(cm.ExecuteScalar())
             Finally
-                Global.Core.NETCore.Database.Close(cm)
+                If cm IsNot Nothing Then Core.NETCore.Database.Close(cm)
             End Try
         End Get
     End Property
