@@ -33,16 +33,17 @@ Public Class NapovedaTests
 
     <Fact>
     Public Sub AddRootSavesANewClass()
+        Dim Name = Unique("Třída z testu")
         Using Frm = OpenScreen()
             RunWithDialogs(Sub() ClickTool(Frm, "AddRoot"),
                 Function(d)
                     If Not TypeOf d Is IxleZa.Napoveda.frmAddRoot Then Return False
-                    Ctl(Of TextBox)(d, "txtTrida").Text = "Třída z testu"
+                    Ctl(Of TextBox)(d, "txtTrida").Text = Name
                     Ctl(Of NumericUpDown)(d, "numKodTridy").Value = 77
                     DirectCast(d, IxleZa.Napoveda.frmAddRoot).BtnOK.PerformClick()
                     Return True
                 End Function)
-            Dim ID = Scalar("SELECT ID FROM SMERNICE WHERE Nazev=@N", "Třída z testu")
+            Dim ID = Scalar("SELECT ID FROM SMERNICE WHERE Nazev=@N", Name)
             Assert.NotNull(ID)
             Assert.Equal(1, CInt(Scalar("SELECT ID_Vrstva FROM SMERNICE WHERE ID=@N", ID)))
             Assert.Equal("77", CStr(Scalar("SELECT Kod FROM SMERNICE WHERE ID=@N", ID)).Trim())
@@ -55,6 +56,7 @@ Public Class NapovedaTests
     <Fact>
     Public Sub AddPutsADirectiveUnderTheSelectedClass()
         Dim Parent = InsertClass("3", "Třída pro podsměrnici", 0)
+        Dim Name = Unique("Podsměrnice z testu")
         Using Frm = OpenScreen()
             SelectRow(Frm, Parent)
             RunWithDialogs(Sub() ClickTool(Frm, "Add"),
@@ -62,7 +64,7 @@ Public Class NapovedaTests
                     If Not TypeOf d Is IxleZa.Napoveda.FrmAddSmernice Then Return False
                     Dim Dlg = DirectCast(d, IxleZa.Napoveda.FrmAddSmernice)
                     Assert.Equal(2, Dlg.Layer)
-                    Ctl(Of Control)(d, "TxtNazev").Text = "Podsměrnice z testu"
+                    Ctl(Of Control)(d, "TxtNazev").Text = Name
                     Ctl(Of Control)(d, "TxtKod").Text = "3.1"
                     Ctl(Of Control)(d, "TxtPopis").Text = "Popis podsměrnice"
                     ' The parents offered are the classes of layer 1; the user picks one.
@@ -74,7 +76,7 @@ Public Class NapovedaTests
                     Return True
                 End Function)
         End Using
-        Dim ID = Scalar("SELECT ID FROM SMERNICE WHERE Nazev=@N", "Podsměrnice z testu")
+        Dim ID = Scalar("SELECT ID FROM SMERNICE WHERE Nazev=@N", Name)
         Assert.NotNull(ID)
         Assert.Equal(Parent, CInt(Scalar("SELECT ID_Parent FROM SMERNICE WHERE ID=@N", ID)))
         Assert.Equal(2, CInt(Scalar("SELECT ID_Vrstva FROM SMERNICE WHERE ID=@N", ID)))
@@ -147,6 +149,11 @@ Public Class NapovedaTests
     End Sub
 
 #Region "Helpers"
+    ''' <summary>A name no earlier run has used.</summary>
+    Private Shared Function Unique(Name As String) As String
+        Return Name & " " & Guid.NewGuid.ToString("N").Substring(0, 8)
+    End Function
+
     Private Shared Sub SetUser(Supervisor As Boolean)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", Supervisor, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
     End Sub
