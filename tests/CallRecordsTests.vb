@@ -23,21 +23,6 @@ Public Class CallRecordsTests
     End Sub
 
 #Region "Helpers"
-    ''' <summary>The main window, whose cursor the list sets while loading.</summary>
-    Private Class NoMainForm
-        Implements Core.NETCore.UserInterface.IMainForm
-        Public Sub RaiseProgress() Implements Core.NETCore.UserInterface.IMainForm.RaiseProgress
-        End Sub
-        Public Sub RaiseProgress(Level As Core.NETCore.UserInterface.ProgressLevel) Implements Core.NETCore.UserInterface.IMainForm.RaiseProgress
-        End Sub
-        Public Sub RaiseProgress(Max As Integer, Val As Integer, Text As String) Implements Core.NETCore.UserInterface.IMainForm.RaiseProgress
-        End Sub
-        Public Sub RaiseProgress(Max As Integer, Val As Integer, Text As String, ByRef Canceled As Boolean, AllowCancel As Boolean) Implements Core.NETCore.UserInterface.IMainForm.RaiseProgress
-        End Sub
-        Public Sub SetCursor(Cursor As Cursor) Implements Core.NETCore.UserInterface.IMainForm.SetCursor
-        End Sub
-    End Class
-
     Private Shared Function Value(Sql As String, ParamArray Args As Object()) As Object
         Using cn = Core.NETCore.Database.Connection
             Using cmd As New SqlCommand(Sql, cn)
@@ -56,10 +41,6 @@ Public Class CallRecordsTests
     Private Shared Function AddRecord(IDKontakt As Integer, Datum As Date, FileName As String, Volajici As String, Smer As Integer, Optional Recording As Byte() = Nothing) As Integer
         Return CInt(Value("INSERT INTO PHONE_CallsRecords (Datum, IDKontakt, FileName, CisloVolaneho, CisloVolajiciho, Smer, CallRecord) VALUES (@P0, @P1, @P2, N'222333444', @P3, @P4, @P5); SELECT SCOPE_IDENTITY()",
                                Datum, IDKontakt, FileName, Volajici, Smer, If(Recording, CType(DBNull.Value, Object))))
-    End Function
-
-    Private Shared Function Find(Of T As Control)(c As Control, Name As String) As T
-        Return CType(c.Controls.Find(Name, True).First(), T)
     End Function
 
     ''' <summary>The first tab of frmCallRecords: the list by date, loaded as frmCallRecords loads it.</summary>

@@ -29,14 +29,6 @@ Public Class ComunicatorTests
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(ID, ID, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
     End Sub
 
-    Private Shared Function Value(Sql As String, Optional ID As Integer = 0) As Object
-        Using cn = Core.NETCore.Database.Connection
-            Dim cm As New SqlCommand(Sql, cn)
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar()
-        End Using
-    End Function
-
     Private Shared Function Message(Odesilatel As Integer, Prijemce As Integer, Typ As Integer, Text As String, Optional Precteno As Integer = 0) As Integer
         Using cn = Core.NETCore.Database.Connection
             Dim cm As New SqlCommand("INSERT INTO NETCOM_Messages (ID_Typ, ID_Odesilatel, ID_Prijemce, Priorita, IsReaded, Datum, Text) VALUES (@Typ, @Od, @Pr, 1, @Read, getdate(), @Text); SELECT SCOPE_IDENTITY()", cn)
@@ -47,10 +39,6 @@ Public Class ComunicatorTests
             cm.Parameters.AddWithValue("@Text", Text)
             Return CInt(cm.ExecuteScalar())
         End Using
-    End Function
-
-    Private Shared Function Find(Of T As Control)(c As Control, Name As String) As T
-        Return CType(c.Controls.Find(Name, True).First(), T)
     End Function
 
     ''' <summary>Opens the centre as MainFormV9's RunModuleInternal does for MAIN_MESSAGES.</summary>

@@ -33,10 +33,6 @@ Public Class LogisticsTests
         Return CInt(Value(Sql & "; SELECT SCOPE_IDENTITY()", Args))
     End Function
 
-    Private Shared Function Find(Of T As Control)(c As Control, Name As String) As T
-        Return CType(c.Controls.Find(Name, True).First(), T)
-    End Function
-
     ''' <summary>Pumps the window's messages until Done holds (background loads report back so).</summary>
     Private Shared Sub WaitFor(Done As Func(Of Boolean))
         Dim Until = Now.AddSeconds(60)

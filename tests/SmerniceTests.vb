@@ -18,18 +18,6 @@ Public Class SmerniceTests
     End Sub
 
 #Region "Helpers"
-    Private Shared Function Value(Sql As String, Optional ID As Integer = 0) As Object
-        Using cn = Core.NETCore.Database.Connection
-            Dim cm As New SqlCommand(Sql, cn)
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar()
-        End Using
-    End Function
-
-    Private Shared Function Find(Of T As Control)(c As Control, Name As String) As T
-        Return CType(c.Controls.Find(Name, True).First(), T)
-    End Function
-
     ''' <summary>Opens the screen as MainForm's RunModuleInternal does for FSMERNICE_.</summary>
     Private Shared Function Open() As FrmSmernice
         Dim F As New FrmSmernice

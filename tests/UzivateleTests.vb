@@ -57,10 +57,6 @@ Public Class UzivateleTests
         Return F
     End Function
 
-    Private Shared Function Find(Of T As Control)(c As Control, Name As String) As T
-        Return CType(c.Controls.Find(Name, True).First(), T)
-    End Function
-
     Private Shared Function Grid(F As Form) As Core.IxleZaGrid
         Return Find(Of Core.IxleZaGrid)(F, "Grd")
     End Function
