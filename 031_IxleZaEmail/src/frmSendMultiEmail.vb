@@ -178,7 +178,7 @@ Public Class frmSendMultiEmail
 
                     Cancel = False
                     For i As Integer = 0 To lstPrijemci.CheckedItems.Count - 1
-                        Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress(lstPrijemci.CheckedItems.Count, i, "Odesílání emailu...", Cancel)
+                        Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress(lstPrijemci.CheckedItems.Count, i, "Odesílání emailu...", Cancel, True)
                         If Cancel Then Exit For
                         Dim Contact As Core.NETCore.Partneri.PartnerContactInfo = CType(lstPrijemci.CheckedItems(i).Tag, Core.NETCore.Partneri.PartnerContactInfo)
                         ' [OSLOVENI] in the body is replaced with the partner's name for each

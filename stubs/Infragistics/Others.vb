@@ -503,6 +503,15 @@ Namespace Infragistics.Win.UltraWinListView
     Public Enum UltraListViewStyle
         Icons = 0 : Tiles : Thumbnails : List : Details
     End Enum
+    Public Enum AutoFitColumns
+        None = 0 : ResizeAllColumns : ExtendLastColumn : HeaderAndData : HeaderAndItems : HeaderOnly
+    End Enum
+    Public Enum ColumnAutoSizeMode
+        None = 0 : HeaderOnly : AllItems : FillRemainingSpace : HeaderAndCellTextAndRemainingColumnWidth : UseMaxWith
+    End Enum
+    Public Enum CheckBoxStyle
+        None = 0 : CheckBox : TriStateCheckBox
+    End Enum
     Public Class UltraListViewColumnBase
         Friend Shown As ColumnHeader
         Private _text As String = ""
@@ -520,10 +529,50 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property Visible As Boolean = True
         Public Property DataType As Type
         Public Property Format As String
+        Public Property Tag As Object
+        Public Property AutoSizeMode As ColumnAutoSizeMode
+        Public Property HeaderAppearance As New Appearance
+        Public Property SubItemAppearance As New Appearance
     End Class
     Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
+        Public Sub New()
+        End Sub
+        Public Sub New(key As String)
+            Me.Key = key
+        End Sub
+    End Class
+    ''' <summary>A sub-item: the cell of an item in a sub-item column, reached by the column's key.</summary>
+    Public Class UltraListViewSubItem
+        Inherits ListViewItem.ListViewSubItem
+        Public Property Appearance As New Appearance
+        Public Property Value As Object
+            Get
+                Return Text
+            End Get
+            Set(value As Object)
+                Text = If(value Is Nothing, "", value.ToString)
+            End Set
+        End Property
+    End Class
+    Public Class SubItemsCollection
+        Private ReadOnly _owner As UltraListViewItem
+        Friend Sub New(owner As UltraListViewItem)
+            _owner = owner
+        End Sub
+        ''' <summary>The sub-item of the column with this key (made on first use, after the main column's).</summary>
+        Default Public ReadOnly Property Item(key As String) As UltraListViewSubItem
+            Get
+                Dim b As ListViewItem = _owner
+                Dim s = TryCast(b.SubItems(key), UltraListViewSubItem)
+                If s Is Nothing Then
+                    s = New UltraListViewSubItem With {.Name = key}
+                    b.SubItems.Add(s)
+                End If
+                Return s
+            End Get
+        End Property
     End Class
     Public Class SubItemColumnsCollection
         Inherits KeyedItems(Of UltraListViewSubItemColumn)
@@ -542,8 +591,20 @@ Namespace Infragistics.Win.UltraWinListView
     Public Class UltraListViewItem
         Inherits ListViewItem
         Public Sub New()
+            SubItems = New SubItemsCollection(Me)
         End Sub
+        Public Shadows ReadOnly Property SubItems As SubItemsCollection
+        ''' <summary>The item's check box (Checked of the ListViewItem).</summary>
+        Public Property CheckState As CheckState
+            Get
+                Return If(Checked, CheckState.Checked, CheckState.Unchecked)
+            End Get
+            Set(value As CheckState)
+                Checked = (value = CheckState.Checked)
+            End Set
+        End Property
         Public Sub New(value As Object, subItems As Object())
+            Me.New()
             Me.Value = value
         End Sub
         Public Property Key As String
@@ -649,6 +710,12 @@ Namespace Infragistics.Win.UltraWinListView
         End Sub
         Public ReadOnly Property Item As UltraListViewItem
     End Class
+    Public Class ItemDoubleClickEventArgs : Inherits EventArgs
+        Public Sub New(item As UltraListViewItem)
+            Me.Item = item
+        End Sub
+        Public ReadOnly Property Item As UltraListViewItem
+    End Class
     Public Class ItemSettings
         Public Property HotTracking As Boolean
         Public Property Appearance As New Appearance
@@ -657,7 +724,20 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property DefaultImage As Image
     End Class
     Public Class ViewSettingsDetails
+        Friend Owner As ListView
+        Private _checkBoxStyle As CheckBoxStyle
         Public Property FullRowSelect As Boolean
+        Public Property ColumnAutoSizeMode As ColumnAutoSizeMode
+        ''' <summary>CheckBox shows the owner's item check boxes.</summary>
+        Public Property CheckBoxStyle As CheckBoxStyle
+            Get
+                Return _checkBoxStyle
+            End Get
+            Set(value As CheckBoxStyle)
+                _checkBoxStyle = value
+                If Owner IsNot Nothing Then Owner.CheckBoxes = (value <> CheckBoxStyle.None)
+            End Set
+        End Property
         Public Property ColumnHeaderStyle As HeaderStyle
         Public Property ImageSize As Size
         Public Property AutoFitColumns As Integer
@@ -669,7 +749,8 @@ Namespace Infragistics.Win.UltraWinListView
         Implements ISupportInitialize
         Public Event ItemSelectionChanging As EventHandler(Of ItemSelectionChangingEventArgs)
         Public Shadows Event ItemSelectionChanged As EventHandler(Of ItemSelectionChangedEventArgs)
-        Public Event ItemDoubleClick As EventHandler(Of ItemActivatedEventArgs)
+        Public Event ItemDoubleClick As EventHandler(Of ItemDoubleClickEventArgs)
+        Public Event ItemActivated As EventHandler(Of ItemActivatedEventArgs)
         Public Sub New()
             Items = New ItemsCollection(MyBase.Items)
             SelectedItems = New SelectedItemsCollection(MyBase.SelectedItems)
@@ -677,7 +758,15 @@ Namespace Infragistics.Win.UltraWinListView
             AddHandler SubItemColumns.CollectionChanged, Sub() ShowColumns()
             HideSelection = False
             View = UltraListViewStyle.Details
+            ViewSettingsDetails.Owner = Me
         End Sub
+        Public ReadOnly Property Appearances As New AppearancesCollection
+        ''' <summary>The items whose check box is checked, in list order.</summary>
+        Public Shadows ReadOnly Property CheckedItems As List(Of UltraListViewItem)
+            Get
+                Return MyBase.Items.Cast(Of UltraListViewItem).Where(Function(i) i.Checked).ToList
+            End Get
+        End Property
         Public Shadows ReadOnly Property Items As ItemsCollection
         Public Shadows ReadOnly Property SelectedItems As SelectedItemsCollection
         Public ReadOnly Property MainColumn As UltraListViewMainColumn
@@ -741,7 +830,11 @@ Namespace Infragistics.Win.UltraWinListView
         End Sub
         Protected Overrides Sub OnDoubleClick(e As EventArgs)
             MyBase.OnDoubleClick(e)
-            If ActiveItem IsNot Nothing Then RaiseEvent ItemDoubleClick(Me, New ItemActivatedEventArgs(ActiveItem))
+            If ActiveItem IsNot Nothing Then RaiseEvent ItemDoubleClick(Me, New ItemDoubleClickEventArgs(ActiveItem))
+        End Sub
+        Protected Overrides Sub OnItemActivate(e As EventArgs)
+            MyBase.OnItemActivate(e)
+            If ActiveItem IsNot Nothing Then RaiseEvent ItemActivated(Me, New ItemActivatedEventArgs(ActiveItem))
         End Sub
     End Class
 End Namespace

@@ -16,6 +16,13 @@ Public Class Partner
         Return iInterface
     End Function
 
+    ''' <summary>Nazev partnera (bez udaju distributora).</summary>
+    Public Overloads Shared ReadOnly Property Nazev(ByVal ID As Integer) As String
+        Get
+            Return Nazev(ID, False)
+        End Get
+    End Property
+
     ''' <summary>
     ''' Vysledek Delete. Dvojice jmen (OK/Deleted ...) nesou stejnou hodnotu; volajici pouzivaji obe.
     ''' </summary>

@@ -5,9 +5,9 @@ Namespace Settings.System
 ''' SMTPServerPass, SMTPServerMailFrom).
 ''' </summary>
 Public Class Email
-    Public Shared ReadOnly Property SMTPSetting As NETCore.Communication.Email.SMTPSetting
+    Public Shared ReadOnly Property SMTPSetting As Global.Core.Settings.SMTPSetting
         Get
-            Return New NETCore.Communication.Email.SMTPSetting With {
+            Return New Global.Core.Settings.SMTPSetting With {
                 .Server = Core.[Shared].Setting.SettingForIxlezaWeb.SMTPServer,
                 .Port = Core.[Shared].Setting.SettingForIxlezaWeb.SMTPServerPort,
                 .Login = Core.[Shared].Setting.SettingForIxlezaWeb.SMTPServerLogin,

@@ -14,15 +14,18 @@ Public Class MailServices
     End Function
 
     ''' <summary>
-    ''' Odesle email. MailTo muze obsahovat vice adres (oddelenych , nebo ;), Attachments cesty
+    ''' Odesle email. MailTo i MailCopy muzou obsahovat vice adres (oddelenych , nebo ;), Attachments cesty
     ''' k prilohy oddelene ; (neexistujici soubory se vynechaji). Vraci False, kdyz se odeslani nezdarilo.
     ''' </summary>
-    Public Shared Function sendmail(ByVal Setting As SMTPSetting, ByVal MailTo As String, ByVal Subject As String, ByVal Body As String, ByVal Attachments As String, Optional ByVal IsBodyHtml As Boolean = False) As Boolean
+    Public Shared Function sendmail(ByVal Setting As Settings.SMTPSetting, ByVal MailTo As String, ByVal Subject As String, ByVal Body As String, ByVal Attachments As String, Optional ByVal IsBodyHtml As Boolean = False, Optional ByVal MailCopy As String = "") As Boolean
         Try
             Using Msg As New MailMessage()
                 Msg.From = New MailAddress(Setting.MailFrom)
                 For Each Adresa In Split(Replace(MailTo & "", ";", ","), ",")
                     If Trim(Adresa).Length > 0 Then Msg.To.Add(Trim(Adresa))
+                Next
+                For Each Adresa In Split(Replace(MailCopy & "", ";", ","), ",")
+                    If Trim(Adresa).Length > 0 Then Msg.CC.Add(Trim(Adresa))
                 Next
                 Msg.Subject = Subject
                 Msg.Body = Body

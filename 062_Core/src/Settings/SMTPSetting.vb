@@ -1,4 +1,4 @@
-Namespace NETCore.Communication.Email
+Namespace Settings
 ''' <summary>
 ''' Pristup k SMTP serveru, pres ktery program odesila emaily.
 ''' </summary>
