@@ -11,7 +11,7 @@ Public Class UI
         Dim cm As New SqlCommand("INSERT INTO SYSTEM_Kontakty_CRM_Session (IDKontakt, IDUzivatel, ID_Doklad, ID_Pripad, Datum, IDTypCRMKontakt, Priorita, Popis, Duvod, CRM_Done) VALUES (@IDKontakt, @IDUzivatel, 0, 0, GetDate(), @Typ, @Priorita, @Popis, @Duvod, 0); SELECT SCOPE_IDENTITY()", NETCore.Database.Connection)
         cm.Parameters.AddWithValue("@IDKontakt", IDKontakt)
         cm.Parameters.AddWithValue("@IDUzivatel", CurrentConnection.mdCurrent.User.ID)
-        cm.Parameters.AddWithValue("@Typ", IDTypCRMKontakt)
+        cm.Parameters.AddWithValue("@Typ", CStr(IDTypCRMKontakt))
         cm.Parameters.AddWithValue("@Priorita", CInt(Priorita))
         cm.Parameters.AddWithValue("@Popis", Popis & "")
         cm.Parameters.AddWithValue("@Duvod", Duvod & "")
