@@ -1,7 +1,7 @@
 Imports Ixleza.Controls.IForm
 Imports Ixleza.Controls
-Imports IxleZa.Core.ASTZalohy.UI
-Imports IxleZa.Core.NETCore
+Imports Core.ASTZalohy.UI
+Imports Core.NETCore
 Public Class ASTZaloha
     Dim iID As Integer = -1
     Public Sub New(ByVal ID As Integer)
@@ -17,25 +17,25 @@ Public Class ASTZaloha
     End Sub
 
     Private Sub Nacist()
-        Dim StavKarty As StavKarty = IxleZa.Core.ASTZalohy.UI.GetStavKarty(iID)
+        Dim StavKarty As StavKarty = Core.ASTZalohy.UI.GetStavKarty(iID)
         ' Quantity left to sell is received minus issued units, so 10 received and 4 issued shows
         ' 6.
         LblKProdeji.Text = StavKarty.MJPrijem - StavKarty.MJVydej
         LblKVraceni.Text = StavKarty.MJVraceniZakaznik - StavKarty.MJVraceniDodavatel
         LblZustatek.Text = StavKarty.MJZustatek
-        Dim HodnotaKarty As HodnotaKarty = IxleZa.Core.ASTZalohy.UI.GetHodnotaKarty(iID)
+        Dim HodnotaKarty As HodnotaKarty = Core.ASTZalohy.UI.GetHodnotaKarty(iID)
         ' Spaces are literal group separators, so 1234567.5 shows as "1 234 567.50".
         LblHodnota.Text = Format(HodnotaKarty.HodnotaZustatek, "# ### ##0.00")
-        Dim Cmd As New SqlClient.SqlCommand("SELECT IDProdukt,IDPodprodukt FROM AST_Karty WHERE ID=@ID", IxleZa.Core.NETCore.Database.Connection)
+        Dim Cmd As New SqlClient.SqlCommand("SELECT IDProdukt,IDPodprodukt FROM AST_Karty WHERE ID=@ID", Core.NETCore.Database.Connection)
         Cmd.Parameters.AddWithValue("@ID", iID)
         Dim DR As SqlClient.SqlDataReader = Cmd.ExecuteReader
         ' With no AST_Karty row, the header labels keep their designer placeholder text.
         If DR.Read Then
-            LblSkladCislo.Text = IxleZa.Core.NETCore.Produkty.Skupina.KodSkupiny(DR.Item("IDProdukt"))
-            LblNazev.Text = IxleZa.Core.NETCore.Produkty.Skupina.Nazev(DR.Item("IDProdukt"))
-            LblDodavatel.Text = IxleZa.Core.NETCore.Partneri.Partner.Nazev(IxleZa.Core.NETCore.Produkty.Produkt.IDDodavatel(DR.Item("IDPodprodukt")))
+            LblSkladCislo.Text = Core.NETCore.Produkty.Skupina.KodSkupiny(DR.Item("IDProdukt"))
+            LblNazev.Text = Core.NETCore.Produkty.Skupina.Nazev(DR.Item("IDProdukt"))
+            LblDodavatel.Text = Core.NETCore.Partneri.Partner.Nazev(Core.NETCore.Produkty.Produkt.IDDodavatel(DR.Item("IDPodprodukt")))
         End If
-        IxleZa.Core.NETCore.Database.Close(DR, Cmd)
+        Core.NETCore.Database.Close(DR, Cmd)
         AstZalohy_Polozky1.Nacist(iID)
     End Sub
 

@@ -2,5 +2,5 @@ Public Module SharedState
     ''' <summary>
     ''' Created on the module's first use and shared by the whole application.
     ''' </summary>
-    Public Core As New Core.CoreOld
+    Public CoreInstance As New Core.CoreOld
 End Module

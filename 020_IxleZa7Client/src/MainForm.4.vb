@@ -543,6 +543,12 @@ Partial Public Class MainForm
 
                 Case "SKLAD_ZALOHY"
                     If AccessRightManager.OveritOpravneni(202) = False Then Exit Sub
+                    Dim F As Type = GetType(IxleZa.ASTZalohy.FrmASTZalohy)
+                    If Not NewWindow And ExistsForm(F.FullName) Then
+                        DirectCast(GetFormByTypeID(F.FullName), Control).BringToFront()
+                    Else
+                        Result = New IxleZa.ASTZalohy.FrmASTZalohy()
+                    End If
 
                 Case "SKLAD_PODKARTY"
                     If AccessRightManager.OveritOpravneni(137) = False Then Exit Sub

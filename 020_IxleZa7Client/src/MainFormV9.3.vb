@@ -381,6 +381,10 @@ Partial Public Class MainFormV9
                     '----------------------------------------------------------------------------
                 Case "SKLAD_ZALOHY"
                     If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(202) Then Exit Function
+                    Dim NewForm As New IxleZa.ASTZalohy.FrmASTZalohy
+                    NewForm.ModuleKey = Key
+                    NewForm.ModuleIndex = InstanceIndex
+                    ChildManager.ShowFormInMDI(NewForm)
                     '_________________________________________________________________________
                 Case "SKLAD_PODKARTY"
                     If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(137) Then Exit Function

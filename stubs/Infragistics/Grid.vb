@@ -413,7 +413,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property CardView As Boolean
         Public Property Header As New BandHeader
         Public ReadOnly Property SortedColumns As SortedColumnsCollection
-        Public ReadOnly Property Summaries As New List(Of Object)
+        Public ReadOnly Property Summaries As New SummarySettingsCollection
         Public ReadOnly Property Layout2 As UltraGridLayout
             Get
                 Return Layout
@@ -543,6 +543,27 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     ''' <summary>A column of a band; its settings go onto the DataGridView column that shows it.</summary>
+    ''' <summary>A band's summaries (footer totals), each over one column.</summary>
+    Public Class SummarySettingsCollection
+        Inherits List(Of SummarySettings)
+        Public Overloads Function Add(ByVal Key As String, ByVal SummaryType As SummaryType, ByVal SourceColumn As UltraGridColumn, ByVal SummaryPosition As SummaryPosition) As SummarySettings
+            Dim S As New SummarySettings With {.Key = Key, .SummaryType = SummaryType, .SourceColumn = SourceColumn, .SummaryPosition = SummaryPosition, .SummaryPositionColumn = SourceColumn}
+            Add(S)
+            Return S
+        End Function
+        Public Function Exists(ByVal Key As String) As Boolean
+            Return Me.Any(Function(S) String.Equals(S.Key, Key, StringComparison.OrdinalIgnoreCase))
+        End Function
+    End Class
+    Public Class SummarySettings
+        Public Property Key As String
+        Public Property SummaryType As SummaryType
+        Public Property SourceColumn As UltraGridColumn
+        Public Property SummaryPosition As SummaryPosition
+        Public Property SummaryPositionColumn As UltraGridColumn
+        Public Property Appearance As New Appearance
+        Public Property DisplayFormat As String = "{0}"
+    End Class
     Public Class UltraGridColumn
         Public Property AllowRowSummaries As AllowRowSummaries
         Public Property AutoCompleteMode As AutoCompleteMode

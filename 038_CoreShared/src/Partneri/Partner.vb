@@ -102,7 +102,7 @@ Public Class Partner
             Return Info
         End Get
     End Property
-    Public Shared ReadOnly Property Nazev(ByVal ID As Integer, ByVal GetDistributorData As Boolean) As String
+    Public Shared ReadOnly Property Nazev(ByVal ID As Integer, Optional ByVal GetDistributorData As Boolean = False) As String
         Get
             ' A site is swapped for its head office before the query, so a site's name is always
             ' its head office's name. NazevProvozovny returns the site's own NazevFirmy instead.

@@ -216,7 +216,7 @@ Namespace NETCore.Produkty
             End Set
         End Property
 
-        Public Shared ReadOnly Property Nazev(ByVal IDSkupina As Integer, ByVal ZobrazitSortiment As Boolean, ZobrazitNazev2 As Boolean) As String
+        Public Shared ReadOnly Property Nazev(ByVal IDSkupina As Integer, Optional ByVal ZobrazitSortiment As Boolean = True, Optional ZobrazitNazev2 As Boolean = False) As String
             Get
 
                 ' The mapped ID is used for both the name lookup and Nazev2.
