@@ -10,12 +10,19 @@ Imports IxleZa.ASTZalohy
 ''' </summary>
 <Collection("Start")>
 Public Class ASTZalohyTests
-    Private Shared IDKarta As Integer
+    Implements IDisposable
+    Private ReadOnly IDKarta As Integer
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
-        If IDKarta = 0 Then IDKarta = NewKarta()
+        IDKarta = NewKarta()
+    End Sub
+
+    ''' <summary>Removes what NewKarta made, so other screens' lists do not see it.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE DOKLADY WHERE ID IN (SELECT ID_Doklad FROM DOKLADY_Polozky WHERE ID_ASTKarta=@ID); DELETE DOKLADY_Polozky WHERE ID_ASTKarta=@ID", IDKarta)
+        Value("DELETE DOKLADY_CIS_Typy WHERE Nazev=N'Příjemka AST'; DELETE SKLAD_Produkty WHERE Kod_Zbozi=N'AST-PREP'; DELETE SKLAD_CIS_Nazvy WHERE Nazev=N'Přepravka AST'; DELETE SYSTEM_Kontakty WHERE NazevFirmy=N'Pivovar Zálohy'; DELETE AST_Karty WHERE ID=@ID", IDKarta)
     End Sub
 
 #Region "Helpers"
@@ -29,7 +36,7 @@ Public Class ASTZalohyTests
         Dim IDProdukt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Nazev, ID_Level) VALUES (N'AST-PREP', @ID, 1); SELECT SCOPE_IDENTITY()", IDNazev))
         Dim IDPodprodukt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent, ID_Level, ID_Dodavatel) VALUES (N'AST-PREP', " & IDProdukt & ", 2, @ID); SELECT SCOPE_IDENTITY()", IDDodavatel))
         Dim ID = CInt(Value("INSERT INTO AST_Karty (IDProdukt, IDPodprodukt, MJ_Nakup, MJ_Prodej, MJ_Vraceni_Zakaznik, MJ_Vraceni_Dodavatel, MJ_Zustatek, Hodnota_Zustatek) VALUES (" & IDProdukt & ", @ID, 10, 4, 1, 0, 7, 1234567.5); SELECT SCOPE_IDENTITY()", IDPodprodukt))
-        Dim IDTyp = CInt(Value("INSERT INTO DOKLADY_CIS_Typy (Nazev) VALUES (N'Příjemka'); SELECT SCOPE_IDENTITY()"))
+        Dim IDTyp = CInt(Value("INSERT INTO DOKLADY_CIS_Typy (Nazev) VALUES (N'Příjemka AST'); SELECT SCOPE_IDENTITY()"))
         Dim IDPrijem = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, Datum, Cislo_Dokladu, ID_Kontakt) VALUES (@ID, '2026-03-02', N'PR-AST-1', " & IDDodavatel & "); SELECT SCOPE_IDENTITY()", IDTyp))
         Dim IDVydej = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, Datum, Cislo_Dokladu, ID_Kontakt) VALUES (@ID, '2026-03-05', N'VY-AST-1', " & IDDodavatel & "); SELECT SCOPE_IDENTITY()", IDTyp))
         Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_ASTKarta, ID_Typ, ID_Produkt, Mnozstvi_Prijem, Mnozstvi_Vydej, Cena_MJ) VALUES (" & IDPrijem & ", @ID, 10, " & IDPodprodukt & ", 10, 0, 50)", ID)
@@ -45,7 +52,7 @@ Public Class ASTZalohyTests
         Return F
     End Function
 
-    Private Shared Function Row(Grid As UltraGrid) As UltraGridRow
+    Private Function Row(Grid As UltraGrid) As UltraGridRow
         Return Grid.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = IDKarta)
     End Function
 #End Region
@@ -69,8 +76,8 @@ Public Class ASTZalohyTests
             Grid.Selected.Rows.Clear()
             Row(Grid).Selected = True
             ' What a double-click on a row does.
-            Dim Seznam = Find(Of ASTZalohy)(F, "AstZalohy1")
-            GetType(ASTZalohy).GetMethod("Edit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Seznam, Nothing)
+            Dim Seznam = Find(Of IxleZa.ASTZalohy.ASTZalohy)(F, "AstZalohy1")
+            GetType(IxleZa.ASTZalohy.ASTZalohy).GetMethod("Edit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Seznam, Nothing)
             Application.DoEvents()
             Using Karta = Application.OpenForms.OfType(Of ASTZaloha).Single()
                 Assert.Equal("6", Find(Of Control)(Karta, "LblKProdeji").Text)
@@ -87,7 +94,7 @@ Public Class ASTZalohyTests
                 Assert.Equal(6.0, CDbl(Lines.Rows(0).Cells("Zustatek").Value))
                 Assert.Equal(10.0, CDbl(Lines.Rows(1).Cells("Zustatek").Value))
                 Assert.Equal("AST záloha výdej", Lines.Rows(0).Cells("TypPolozky").Value)
-                Assert.Equal("Příjemka", Lines.Rows(0).Cells("TypDokladu").Value)
+                Assert.Equal("Příjemka AST", Lines.Rows(0).Cells("TypDokladu").Value)
             End Using
         End Using
     End Sub
