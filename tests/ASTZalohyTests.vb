@@ -70,6 +70,20 @@ Public Class ASTZalohyTests
     End Sub
 
     <Fact>
+    Public Sub SKLAD_ZALOHY_FindBarSearchesSupplierAndCode()
+        Using F = Open()
+            Dim Bar = Find(Of Core.AXFindBar)(F, "AxFindBar1")
+            Dim Grid = Find(Of UltraGrid)(F, "Grd")
+            Bar.FindedText = "Pivovar Zálohy"
+            Find(Of Button)(Bar, "BtnFind").PerformClick()
+            Assert.Equal(IDKarta, CInt(Grid.Rows.Cast(Of UltraGridRow).Single().Cells("ID").Value))
+            Bar.FindedText = "žádná taková přepravka"
+            Find(Of Button)(Bar, "BtnFind").PerformClick()
+            Assert.Equal(0, Grid.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SKLAD_ZALOHY_OpensTheSelectedCard()
         Using F = Open()
             Dim Grid = Find(Of UltraGrid)(F, "Grd")
