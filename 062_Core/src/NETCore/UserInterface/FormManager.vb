@@ -1,19 +1,15 @@
 Namespace NETCore.UserInterface
 ''' <summary>
-''' Zobrazuje okna, ktera casti otviraji (nemodalne).
+''' Zobrazuje okna casti: okno se otevre nad formularem, na kterem lezi Owner (bez Owner samostatne).
+''' Owner muze byt i trida, ktera neni ovladacem (PCL casti): okno je pak samostatne.
 ''' </summary>
 Public Class FormManager
-    ''' <summary>
-    ''' Zobrazi okno; kdyz volajici lezi v okne, je to okno jeho vlastnikem.
-    ''' </summary>
-    Public Shared Sub Show(ByVal frm As Form, ByVal Caller As Object)
-        Dim Owner As Form = Nothing
-        If TypeOf Caller Is Control Then Owner = CType(Caller, Control).FindForm
-        If Owner IsNot Nothing AndAlso Owner IsNot frm AndAlso Owner.Visible Then
-            frm.Show(Owner)
-        Else
-            frm.Show()
-        End If
+
+    Public Shared Sub Show(ByVal Form As Form, ByVal Owner As Object)
+        Dim OwnerControl As Control = TryCast(Owner, Control)
+        Dim OwnerForm As Form = If(OwnerControl Is Nothing, Nothing, OwnerControl.FindForm)
+        If OwnerForm Is Nothing OrElse OwnerForm Is Form Then Form.Show() Else Form.Show(OwnerForm)
     End Sub
+
 End Class
 End Namespace
