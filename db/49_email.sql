@@ -1,8 +1,8 @@
 -- Tables that 031 IxleZa.Email reads and writes (frmSendEmail, frmSendMultiEmail): the users'
 -- mail accounts that the sender list offers (Core's Settings.User.Email), the CRM session that
--- each sent multi-recipient message leaves at its partner (Core's CRM.UI.AddSession), and the
--- name columns that Partner.Nazev puts in for [OSLOVENI]. The system sender is the SMTP rows of
--- Z_SYSTEM_GLOBAL_SETTING (038 SettingForIxlezaWeb).
+-- each sent multi-recipient message leaves at its partner (Core's CRM.UI.AddSession). The name
+-- columns that Partner.Nazev puts in for [OSLOVENI] are added by 50_astzalohy.sql. The system
+-- sender is the SMTP rows of Z_SYSTEM_GLOBAL_SETTING (038 SettingForIxlezaWeb).
 
 -- A user's mail accounts: Hlavni=1 is the user's own (main) account, the others are additional
 -- accounts, each with its SMTP server and sender address (Email).
@@ -32,15 +32,4 @@ CREATE TABLE SYSTEM_Kontakty_CRM_Session (
     Duvod nvarchar(max) NULL,
     CRM_Done int NULL
 )
-GO
-
--- Partners' name parts (a person's titles, names and suffix; an organisation's legal form, a
--- row of a_Ciselnik), read by Partner.Nazev.
-ALTER TABLE SYSTEM_Kontakty ADD
-    TitulPredJmenem nvarchar(50) NULL,
-    KrestniJmeno nvarchar(100) NULL,
-    Prijmeni nvarchar(100) NULL,
-    TitulZaJmenem nvarchar(50) NULL,
-    Pridomek nvarchar(100) NULL,
-    FormaPravOsoby int NULL
 GO

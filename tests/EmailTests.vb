@@ -15,6 +15,10 @@ Imports Infragistics.Win.UltraWinListView
 ''' </summary>
 <Collection("Start")>
 Public Class EmailTests
+    Implements IDisposable
+
+    ''' <summary>The partners a test made; they go again with their CRM sessions, as other lists read all partners.</summary>
+    Private ReadOnly Partners As New List(Of Integer)
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
@@ -22,6 +26,13 @@ Public Class EmailTests
         Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
         ' As MapClasses does.
         Core.NETCore.Communication.Email.Email.SetNew(IxleZa.Email.PCL.GetInterface)
+        Value("DELETE FROM UZIVATELE_Emaily WHERE ID_Uzivatel=1")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each ID In Partners
+            Value("DELETE FROM SYSTEM_Kontakty_CRM_Session WHERE IDKontakt=@P0; DELETE FROM SYSTEM_Kontakty WHERE ID=@P0", ID)
+        Next
         Value("DELETE FROM UZIVATELE_Emaily WHERE ID_Uzivatel=1")
     End Sub
 
@@ -42,8 +53,9 @@ Public Class EmailTests
         Return CInt(Value("INSERT INTO UZIVATELE_Emaily (ID_Uzivatel, Hlavni, Email, SMTPServer, SMTPPort, SMTPLogin, SMTPPass) VALUES (1, @P0, @P1, N'127.0.0.1', @P2, N'', N''); SELECT SCOPE_IDENTITY()", Hlavni, Address, Port))
     End Function
 
-    Private Shared Function NewPartner(Nazev As String) As Integer
-        Return CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu) VALUES (@P0, 0); SELECT SCOPE_IDENTITY()", Nazev))
+    Private Function NewPartner(Nazev As String) As Integer
+        Partners.Add(CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu) VALUES (@P0, 0); SELECT SCOPE_IDENTITY()", Nazev)))
+        Return Partners.Last
     End Function
 
     ''' <summary>A port where nothing listens.</summary>
