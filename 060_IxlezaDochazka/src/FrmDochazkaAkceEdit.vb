@@ -21,8 +21,8 @@ Public Class FrmDochazkaAkceEdit
         ' With no row for iID, the controls keep their designer values.
         If Not oRs.EOF Then
             ' Both columns must hold a date, because a DateTime variable cannot take a null.
-            Dim DatumZacatekAkce As DateTime = oRs.Fields("Datum").Value
-            Dim DatumKonecAkce As DateTime = oRs.Fields("DatumProtiAkce").Value
+            Dim DatumZacatekAkce As System.DateTime = oRs.Fields("Datum").Value
+            Dim DatumKonecAkce As System.DateTime = oRs.Fields("DatumProtiAkce").Value
             dtmAkce.Value = DatumZacatekAkce
             dtmProtiAkce.Value = DatumKonecAkce
 

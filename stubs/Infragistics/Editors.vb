@@ -720,3 +720,14 @@ Namespace Infragistics.Win.UltraWinMaskedEdit
         End Property
     End Class
 End Namespace
+
+Namespace Infragistics.Shared
+    ''' <summary>Step of a date editor's spin buttons, per date part.</summary>
+    Public Class DateTimeIncrement
+        Public Property Years As Integer
+        Public Property Months As Integer
+        Public Property Days As Integer
+        Public Property Hours As Integer
+        Public Property Minutes As Integer
+    End Class
+End Namespace

@@ -268,6 +268,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property ButtonConnectorColor As Color
         Public Property Hidden As Boolean = True
         Public Property Appearance As New Appearance
+        Public Property BandLabelAppearance As New Appearance
+        Public Property PromptAppearance As New Appearance
         Public Property BorderStyle As UIElementBorderStyle
     End Class
 
@@ -1641,6 +1643,29 @@ Namespace Infragistics.Win.UltraWinGrid
             DisplayLayout.UIElement.LastElementEntered = DisplayLayout.UIElement.ElementFromPoint(e.Location)
         End Sub
 #End Region
+    End Class
+
+    ''' <summary>
+    ''' Drop-down with a grid list: a ComboBox whose list layout (DisplayLayout) is that of an
+    ''' UltraGrid kept behind it.
+    ''' </summary>
+    Public Class UltraCombo
+        Inherits ComboBox
+        Implements ISupportInitialize
+        Private ReadOnly _list As New UltraGrid
+        Public ReadOnly Property DisplayLayout As UltraGridLayout
+            Get
+                Return _list.DisplayLayout
+            End Get
+        End Property
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then _list.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
     End Class
 
 End Namespace

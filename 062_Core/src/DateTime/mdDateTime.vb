@@ -1,0 +1,27 @@
+Namespace DateTime
+''' <summary>
+''' Kalendar: statni svatky podle seznamu svatku (KALENDAR_SeznamSvatku, mesic a den).
+''' </summary>
+Public Module mdDateTime
+
+    ''' <summary>True, kdyz na den a mesic datumu pripada svatek ze seznamu svatku.</summary>
+    Public Function JeSvatek(ByVal Datum As Date) As Boolean
+        Return GetSvatek(Datum) IsNot Nothing
+    End Function
+
+    ''' <summary>Nazev svatku pripadajiciho na datum; bez svatku Nothing.</summary>
+    Public Function GetSvatek(ByVal Datum As Date) As String
+        Dim cm As New SqlCommand("SELECT Nazev FROM KALENDAR_SeznamSvatku WHERE Mesic=@Mesic AND Den=@Den", Core.NETCore.Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Mesic", Datum.Month)
+            cm.Parameters.AddWithValue("@Den", Datum.Day)
+            Dim Nazev As Object = cm.ExecuteScalar()
+            If Nazev Is Nothing Then Return Nothing
+            Return Nazev & ""
+        Finally
+            Core.NETCore.Database.Close(cm)
+        End Try
+    End Function
+
+End Module
+End Namespace

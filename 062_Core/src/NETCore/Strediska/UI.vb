@@ -1,0 +1,28 @@
+Namespace NETCore.Strediska
+''' <summary>
+''' Vyber strediska (PROVOZOVNY_CIS_Strediska) v combo boxu.
+''' </summary>
+Public Class UI
+
+    ''' <summary>
+    ''' Naplni combo strediska (hodnota ID, text cislo a nazev) a vybere IDStredisko. S
+    ''' PrazdnaPolozka je na zacatku polozka s hodnotou -1 a textem TextPrazdne (napr. "všechny").
+    ''' </summary>
+    Public Shared Sub FillListOfStrediska(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDStredisko As Integer, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal TextPrazdne As String = "")
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(-1, TextPrazdne)
+        Dim cm As New SqlCommand("SELECT ID, Number, Nazev FROM PROVOZOVNY_CIS_Strediska ORDER BY Number, Nazev", Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            rd = cm.ExecuteReader
+            While rd.Read
+                Cbo.Items.Add(CInt(rd("ID")), Trim(Trim(rd("Number") & "") & " " & Trim(rd("Nazev") & "")))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Cbo.Value = IDStredisko
+    End Sub
+
+End Class
+End Namespace

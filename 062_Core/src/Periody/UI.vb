@@ -1,0 +1,43 @@
+Namespace Periody
+''' <summary>
+''' Vyber obdobi v combo boxech (roky, mesice); prevod mesice na ctvrtleti dedi z Core.Shared.Periody.UI (038).
+''' </summary>
+Public Class UI
+    Inherits Core.[Shared].Periody.UI
+
+    ''' <summary>
+    ''' Naplni combo roky OdRoku..DoRoku (hodnota i text je rok) a vybere rok Vybrany. S PrazdnaPolozka je
+    ''' na zacatku polozka s hodnotou 0 a prazdnym textem.
+    ''' </summary>
+    Public Shared Sub SeznamRoku(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal OdRoku As Integer, ByVal DoRoku As Integer, ByVal Vybrany As Integer, ByVal PrazdnaPolozka As Boolean)
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(0, "")
+        For Rok As Integer = OdRoku To DoRoku
+            Cbo.Items.Add(Rok, CStr(Rok))
+        Next
+        Cbo.Value = Vybrany
+    End Sub
+
+    ''' <summary>
+    ''' Roky od 1990 do pristiho roku (vybrany rok nejvyse o pet let dal), vybran rok Vybrany.
+    ''' </summary>
+    Public Shared Sub SeznamRoku(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Vybrany As Integer, ByVal PrazdnaPolozka As Boolean)
+        SeznamRoku(Cbo, Math.Min(1990, Vybrany), Math.Max(Now.Year + 1, Vybrany + 5), Vybrany, PrazdnaPolozka)
+    End Sub
+
+    ''' <summary>
+    ''' Naplni combo mesici 1..12 a vybere mesic Vybrany. S NazvyMesicu je textem nazev mesice
+    ''' (leden, unor ...), jinak jeho cislo. S PrazdnaPolozka je na zacatku polozka s hodnotou 0.
+    ''' </summary>
+    Public Shared Sub SeznamMesicu(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Vybrany As Integer, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal NazvyMesicu As Boolean = True)
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(0, "")
+        Dim Kultura As New System.Globalization.CultureInfo("cs-CZ")
+        For Mesic As Integer = 1 To 12
+            Cbo.Items.Add(Mesic, If(NazvyMesicu, Kultura.DateTimeFormat.GetMonthName(Mesic), CStr(Mesic)))
+        Next
+        Cbo.Value = Vybrany
+    End Sub
+
+End Class
+End Namespace
