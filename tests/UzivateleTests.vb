@@ -197,8 +197,19 @@ Public Class UzivateleTests
             ' Granted: the save dialog asks for the file and the listed rows are written to it.
             NewAccess(IDUser, 268, 1, Now)
             Dim FileName = Path.Combine(Path.GetTempPath(), "pristupy-" & Guid.NewGuid.ToString("N") & ".xlsx")
+            ' The dialog opens on the current folder: an empty one keeps its listing short.
+            Dim Folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "pristupy-" & Guid.NewGuid.ToString("N"))).FullName
+            Dim WasFolder = Environment.CurrentDirectory
+            Environment.CurrentDirectory = Folder
             Assert.True(WithDialog(Of Form)(Sub() ClickExport(F),
                                             Sub(d)
+                                                ' Mono's dialog lists the folder on a worker thread that must finish before
+                                                ' the dialog closes: let it.
+                                                Dim Until = Now.AddSeconds(1.5)
+                                                Do While Now < Until
+                                                    Application.DoEvents()
+                                                    Threading.Thread.Sleep(20)
+                                                Loop
                                                 ' The file name box offers the exporter's name.
                                                 Dim Name = d.Controls.OfType(Of ComboBox).First(Function(c) c.Text = "Export.xlsx")
                                                 Name.Text = FileName
@@ -213,6 +224,8 @@ Public Class UzivateleTests
                 Assert.Equal(Grid(F).Rows.Count + 1, Ws.Dimension.End.Row)
             End Using
             File.Delete(FileName)
+            Environment.CurrentDirectory = WasFolder
+            Directory.Delete(Folder)
         End Using
         Finally
             Core.CurrentConnection.mdCurrent.User = Admin
