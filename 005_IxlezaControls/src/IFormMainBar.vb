@@ -876,6 +876,7 @@ Public Class IFormMainBar
         LastCompleteSixMonths = 13
         LastCompleteYear = 14
         CurrentMonth = 20
+        ThisYear = 21
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges
@@ -921,6 +922,9 @@ Public Class IFormMainBar
                 DateEditorTo.Value = Now
             Case StartDateRanges.CurrentMonth
                 DateEditorFrom.Value = New Date(Now.Year, Now.Month, 1)
+                DateEditorTo.Value = Now
+            Case StartDateRanges.ThisYear
+                DateEditorFrom.Value = New Date(Now.Year, 1, 1)
                 DateEditorTo.Value = Now
             Case StartDateRanges.LastCompleteQuarter
 

@@ -22,4 +22,8 @@ Public Enum SearchOptions
     ''' The owning screen matches the entered value itself; no search mode button is checked
     ''' </summary>
     Owner
+    ''' <summary>
+    ''' Full-text search: the stored value contains the entered value (the same as Contains)
+    ''' </summary>
+    Fulltext = Contains
 End Enum

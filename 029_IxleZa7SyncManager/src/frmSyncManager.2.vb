@@ -38,11 +38,6 @@ Partial Public Class frmSyncManager
     Private List_cm_Suppliers As New SqlClient.SqlCommand
     Private iIsPopulatingList As Boolean = False
     Private IsPopulatingProfiles As Boolean = False
-    ''' <summary>
-    ''' IDDefaultProfile is 0 unless it is assigned before the form's Load event runs, because Load
-    ''' passes it straight to LoadProfiles.
-    ''' </summary>
-    Private Property IDDefaultProfile As Integer
     Private Sub frmSyncConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadProfiles(IDDefaultProfile)
         ' LoadProfiles must run first so the toolbar combo has a selected item. If nothing is

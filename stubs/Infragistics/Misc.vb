@@ -13,6 +13,9 @@ Namespace Infragistics.Win.Misc
         WindowsVista
         WindowsXPCommand
     End Enum
+    Public Enum GroupBoxBorderStyle
+        [Default] = 0 : None : RectangularSolid : RectangularAlphaBlend : Rounded4 : RoundedSolid : RoundedSharp : Flat : VisualStudioLike : MonthCalendar
+    End Enum
     Public Enum GroupBoxHeaderPosition
         [Default] = 0 : TopOnBorder : TopInsideBorder : TopOutsideBorder : BottomOnBorder : LeftOnBorder : RightOnBorder
     End Enum
@@ -276,7 +279,7 @@ Namespace Infragistics.Win.Misc
         Public Property HeaderBorderStyle As UIElementBorderStyle
         Public Property UseMnemonic As Boolean = True
         Public Property TextRenderingMode As TextRenderingMode
-        Public Property BorderStyle As Integer
+        Public Property BorderStyle As GroupBoxBorderStyle
         Public Property UseAppStyling As Boolean = True
         Public Property UseOsThemes As DefaultableBoolean
         Public Property DrawFilter As IUIElementDrawFilter

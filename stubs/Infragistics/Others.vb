@@ -503,6 +503,29 @@ Namespace Infragistics.Win.UltraWinListView
     Public Enum UltraListViewStyle
         Icons = 0 : Tiles : Thumbnails : List : Details
     End Enum
+    Public Enum CheckBoxStyle
+        None = 0 : CheckBox
+    End Enum
+    Public Enum AutoFitColumns
+        None = 0 : ResizeAllColumns
+    End Enum
+    Public Enum SelectionType
+        [Default] = 0 : None : [Single] : Extended
+    End Enum
+    ''' <summary>A sub-item by its column key, with its value and appearance.</summary>
+    Public Class UltraListViewSubItem
+        Public Property Value As Object
+        Public Property Appearance As New Appearance
+    End Class
+    Public Class SubItemsCollection
+        Private ReadOnly _items As New Dictionary(Of String, UltraListViewSubItem)
+        Default Public ReadOnly Property Item(key As String) As UltraListViewSubItem
+            Get
+                If Not _items.ContainsKey(key) Then _items(key) = New UltraListViewSubItem
+                Return _items(key)
+            End Get
+        End Property
+    End Class
     Public Class UltraListViewColumnBase
         Friend Shown As ColumnHeader
         Private _text As String = ""
@@ -518,12 +541,19 @@ Namespace Infragistics.Win.UltraWinListView
         End Property
         Public Property Width As Integer = 100
         Public Property Visible As Boolean = True
+        Public Property VisiblePositionInDetailsView As Integer
         Public Property DataType As Type
         Public Property Format As String
     End Class
     Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
+        Public Sub New()
+        End Sub
+        Public Sub New(key As String)
+            Me.Key = key
+            Me.Text = key
+        End Sub
     End Class
     Public Class SubItemColumnsCollection
         Inherits KeyedItems(Of UltraListViewSubItemColumn)
@@ -546,6 +576,20 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub New(value As Object, subItems As Object())
             Me.Value = value
         End Sub
+        ''' <summary>An item with its key; the key is also its text until Value is set.</summary>
+        Public Sub New(key As String)
+            Me.Key = key
+            Me.Text = key
+        End Sub
+        Public Shadows ReadOnly Property SubItems As New SubItemsCollection
+        Public Property CheckState As CheckState
+            Get
+                Return If(Checked, CheckState.Checked, CheckState.Unchecked)
+            End Get
+            Set(value As CheckState)
+                Checked = (value = CheckState.Checked)
+            End Set
+        End Property
         Public Property Key As String
             Get
                 Return Name
@@ -643,6 +687,14 @@ Namespace Infragistics.Win.UltraWinListView
     End Class
     Public Class ItemSelectionChangedEventArgs : Inherits EventArgs
     End Class
+    Public Class ItemCheckStateChangingEventArgs : Inherits CancelEventArgs
+        Public Sub New(item As UltraListViewItem, newValue As CheckState)
+            Me.Item = item
+            Me.NewValue = newValue
+        End Sub
+        Public ReadOnly Property Item As UltraListViewItem
+        Public ReadOnly Property NewValue As CheckState
+    End Class
     Public Class ItemActivatedEventArgs : Inherits EventArgs
         Public Sub New(item As UltraListViewItem)
             Me.Item = item
@@ -650,6 +702,8 @@ Namespace Infragistics.Win.UltraWinListView
         Public ReadOnly Property Item As UltraListViewItem
     End Class
     Public Class ItemSettings
+        Public Property HideSelection As Boolean
+        Public Property SelectionType As SelectionType
         Public Property HotTracking As Boolean
         Public Property Appearance As New Appearance
         Public Property SelectedAppearance As New Appearance
@@ -657,6 +711,18 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property DefaultImage As Image
     End Class
     Public Class ViewSettingsDetails
+        Friend Owner As ListView
+        Private _check As CheckBoxStyle
+        ''' <summary>CheckBox shows the owner's check boxes.</summary>
+        Public Property CheckBoxStyle As CheckBoxStyle
+            Get
+                Return _check
+            End Get
+            Set(value As CheckBoxStyle)
+                _check = value
+                If Owner IsNot Nothing Then Owner.CheckBoxes = (value = CheckBoxStyle.CheckBox)
+            End Set
+        End Property
         Public Property FullRowSelect As Boolean
         Public Property ColumnHeaderStyle As HeaderStyle
         Public Property ImageSize As Size
@@ -670,12 +736,14 @@ Namespace Infragistics.Win.UltraWinListView
         Public Event ItemSelectionChanging As EventHandler(Of ItemSelectionChangingEventArgs)
         Public Shadows Event ItemSelectionChanged As EventHandler(Of ItemSelectionChangedEventArgs)
         Public Event ItemDoubleClick As EventHandler(Of ItemActivatedEventArgs)
+        Public Event ItemCheckStateChanging As EventHandler(Of ItemCheckStateChangingEventArgs)
         Public Sub New()
             Items = New ItemsCollection(MyBase.Items)
             SelectedItems = New SelectedItemsCollection(MyBase.SelectedItems)
             MainColumn = New UltraListViewMainColumn With {.Key = "MainColumn", .Text = ""}
             AddHandler SubItemColumns.CollectionChanged, Sub() ShowColumns()
             HideSelection = False
+            ViewSettingsDetails.Owner = Me
             View = UltraListViewStyle.Details
         End Sub
         Public Shadows ReadOnly Property Items As ItemsCollection
@@ -738,6 +806,12 @@ Namespace Infragistics.Win.UltraWinListView
             RaiseEvent ItemSelectionChanging(Me, New ItemSelectionChangingEventArgs)
             MyBase.OnItemSelectionChanged(e)
             RaiseEvent ItemSelectionChanged(Me, New ItemSelectionChangedEventArgs)
+        End Sub
+        Protected Overrides Sub OnItemCheck(e As ItemCheckEventArgs)
+            Dim a As New ItemCheckStateChangingEventArgs(CType(MyBase.Items(e.Index), UltraListViewItem), e.NewValue)
+            RaiseEvent ItemCheckStateChanging(Me, a)
+            If a.Cancel Then e.NewValue = e.CurrentValue
+            MyBase.OnItemCheck(e)
         End Sub
         Protected Overrides Sub OnDoubleClick(e As EventArgs)
             MyBase.OnDoubleClick(e)

@@ -19,5 +19,11 @@ Public MustInherit Class IxlezaInterface_Partner
         Return Open(ID, "")
     End Function
 
+    '''<summary>Otevre seznam partneru k vyberu; vraci ID vybraneho nebo 0.</summary>
+    Public MustOverride Function List() As Integer
+
+    '''<summary>Otevre nastaveni dodavatele.</summary>
+    Public MustOverride Sub ShowSetting_Supplier(ByVal IDSupplier As Integer)
+
 End Class
 End Namespace

@@ -64,5 +64,29 @@ Public Class Partner
         End Try
     End Function
 
+    ''' <summary>
+    ''' Nazev partnera z vlastni databaze (bez dat distributora).
+    ''' </summary>
+    Public Overloads Shared ReadOnly Property Nazev(ByVal ID As Integer) As String
+        Get
+            Return Nazev(ID, False)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Zkratka dodavatele (SYSTEM_Kontakty.JeDodavatel_Zkratka); prazdna, kdyz partner neni.
+    ''' </summary>
+    Public Shared ReadOnly Property ZkratkaDodavatele(ByVal ID As Integer) As String
+        Get
+            Dim cm As New SqlCommand("SELECT JeDodavatel_Zkratka FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                Return Trim(cm.ExecuteScalar & "")
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+    End Property
+
 End Class
 End Namespace

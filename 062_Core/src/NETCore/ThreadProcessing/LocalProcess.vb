@@ -1,0 +1,100 @@
+Imports System.ComponentModel
+Namespace NETCore.ThreadProcessing
+''' <summary>
+''' Lokalni proces na pozadi (BackgroundWorker): volajici zpracuje DoWork, prubeh hlasi
+''' DoWorkReportProgress (udalost ReportProgress) a konec JustDoWorkCompleted.
+''' </summary>
+Public Class LocalProcess
+
+    <Flags()> Public Enum ResultTypes As Integer
+        NoResult = 0
+        ResultDefault = 0
+        DataTable = 1
+        DataSet = 2
+        Recordset = 4
+        Collection = 8
+        GenericList = 16
+        Ok = 32
+        ResultOK = 32
+        ResultCancel = 64
+        ResultUnknow = 128
+        ProgressType = 256
+        MsgBoxType = 512
+        Any = 1023
+    End Enum
+
+    Public Event DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs)
+    Public Event ReportProgress(ByVal e As ProgressChangedEventArgs)
+    Public Event JustDoWorkCompleted(ByVal Result As Object, ByVal Canceled As Boolean)
+    Public Event AsyncOperationBegin()
+    Public Event AsyncOperationEnd()
+
+    Private WithEvents bw As New BackgroundWorker With {.WorkerReportsProgress = True, .WorkerSupportsCancellation = True}
+
+    Public ReadOnly Property Command As String
+    Public ReadOnly Property Timeout As Integer
+    Public ReadOnly Property ResultType As ResultTypes
+    Public ReadOnly Property ExpensiveLevel As Enums.ProcessExpensiveLevels
+    Public ReadOnly Property Description As String
+    Public Property AllowCancel As Boolean
+
+    Public Sub New(ByVal Command As String, ByVal Timeout As Integer, ByVal ResultType As ResultTypes, ByVal AllowCancel As Boolean, ByVal ShowProgress As Boolean, ByVal ExpensiveLevel As Enums.ProcessExpensiveLevels, ByVal Description As String)
+        Me.Command = Command
+        Me.Timeout = Timeout
+        Me.ResultType = ResultType
+        Me.AllowCancel = AllowCancel
+        Me.ExpensiveLevel = ExpensiveLevel
+        Me.Description = Description
+    End Sub
+
+    Public ReadOnly Property IsWorking As Boolean
+        Get
+            Return bw.IsBusy
+        End Get
+    End Property
+
+    Public ReadOnly Property CancelPending As Boolean
+        Get
+            Return bw.CancellationPending
+        End Get
+    End Property
+
+    Public Sub Start()
+        RaiseEvent AsyncOperationBegin()
+        bw.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>
+    ''' Zada zruseni; DoWork je ma sledovat pres CancelPending.
+    ''' </summary>
+    Public Sub Cancel()
+        If AllowCancel AndAlso bw.IsBusy Then bw.CancelAsync()
+    End Sub
+
+    Public Sub DoWorkReportProgress(ByVal Percent As Integer, Optional ByVal UserState As Object = Nothing)
+        bw.ReportProgress(Percent, UserState)
+    End Sub
+
+    Private Sub bw_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles bw.DoWork
+        RaiseEvent DoWork(Me, e)
+        If bw.CancellationPending Then e.Cancel = True
+    End Sub
+
+    Private Sub bw_ProgressChanged(ByVal sender As Object, ByVal e As ProgressChangedEventArgs) Handles bw.ProgressChanged
+        RaiseEvent ReportProgress(e)
+    End Sub
+
+    Private Sub bw_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles bw.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            UI.ErrorHandler.HandleErr(e.Error, System.Reflection.MethodBase.GetCurrentMethod())
+            RaiseEvent JustDoWorkCompleted(Nothing, True)
+        ElseIf e.Cancelled Then
+            RaiseEvent JustDoWorkCompleted(Nothing, True)
+        Else
+            RaiseEvent JustDoWorkCompleted(e.Result, False)
+        End If
+        RaiseEvent AsyncOperationEnd()
+    End Sub
+
+End Class
+End Namespace
