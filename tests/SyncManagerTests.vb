@@ -1,0 +1,96 @@
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinListView
+
+''' <summary>
+''' Menu key SyncCentral (IxleZa._7.SyncManager.frmSyncManager) through 029's own code: the saved
+''' profile connects to the central server (the SQL Server stand-in answers as it), lists the
+''' suppliers allowed to the customer, and Start takes the products of the selected central
+''' supplier over to its local partner.
+''' </summary>
+<Collection("Start")>
+Public Class SyncManagerTests
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+    End Sub
+
+    Private Shared Function Value(Sql As String, ParamArray Args As Object()) As Object
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlCommand(Sql, cn)
+            For i As Integer = 0 To Args.Length - 1
+                cm.Parameters.AddWithValue("@p" & i, Args(i))
+            Next
+            Return cm.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub WaitFor(Done As Func(Of Boolean))
+        Dim Until = Now.AddSeconds(60)
+        Do Until Done() OrElse Now > Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(Done())
+    End Sub
+
+    ''' <summary>The base profile pointing at the central stand-in with the sync user.</summary>
+    Private Shared Sub SaveBaseProfile(Login As String, CentralSupplier As Integer, LocalPartner As Integer)
+        Dim c As New Core.IxlezaSyncManagerConfiguration(-1)
+        With c.ConnectionSetting
+            .Server = StandInConnectFile.Server : .Database = StandInConnectFile.Database
+            .User = StandInConnectFile.Login : .Pwd = StandInConnectFile.Password
+            .SyncServerLogin = Login : .SyncServerPwd = "sync"
+        End With
+        c.chkSynchronizovatDodavatele = True
+        c.Suppliers.Clear()
+        c.Suppliers.Add(New Core.IxlezaSyncManagerConfiguration.SupplierConfig With {.IDOnCentral = CentralSupplier, .IDOnLocal = LocalPartner, .Selected = True})
+        c.Save(False)
+        Value("UPDATE GLOBAL_CentralSyncConfiguration SET IsDefault=0")
+    End Sub
+
+    <Fact>
+    Public Sub StartTakesTheCentralSuppliersProductsOver()
+        Dim Tag As String = Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim Central As Integer = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel_Zbozi, JeDodavatel_Zkratka) VALUES (@p0, 1, @p1); SELECT SCOPE_IDENTITY()", "Centrální " & Tag, "C" & Tag))
+        Dim Local As Integer = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (@p0); SELECT SCOPE_IDENTITY()", "Místní " & Tag))
+        Value("INSERT INTO SYSTEM_Kontakty_AllowSupplier (ID_Customer, ID_Supplier, ID_Typ) VALUES (1, @p0, 0)", Central)
+        Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, DINFO_Vaha, ID_Dodavatel) VALUES (@p0, 'BOSCH', 1.5, @p1)", "A" & Tag, Central)
+        Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, DINFO_Vaha, ID_Dodavatel) VALUES (@p0, 'FEBI', 2.5, @p1)", "B" & Tag, Central)
+        SaveBaseProfile("sync", Central, Local)
+
+        Dim f As New IxleZa._7.SyncManager.frmSyncManager()
+        Try
+            f.Show()
+            Dim Suppliers = TestHelpers.Find(Of UltraListView)(f, "lstDodavatele")
+            WaitFor(Function() Suppliers.Items.Exists(CStr(Central)))
+            Dim Item = Suppliers.Items(CStr(Central))
+            Assert.Equal(CheckState.Checked, Item.CheckState)
+            Assert.Equal(Local, CInt(Item.Tag))
+
+            Dim Start = TestHelpers.Find(Of Control)(f, "btnStart")
+            CType(Start, Infragistics.Win.Misc.UltraButton).PerformClick()
+            WaitFor(Function() Start.Enabled AndAlso CInt(Value("SELECT count(*) FROM SKLAD_Produkty WHERE ID_Dodavatel=@p0", Local)) = 2)
+            Assert.Equal(1.5, CDbl(Value("SELECT DINFO_Vaha FROM SKLAD_Produkty WHERE ID_Dodavatel=@p0 AND Kod_Zbozi=@p1 AND TecDoc_BrandName='BOSCH'", Local, "A" & Tag)))
+            WaitFor(Function() TestHelpers.Find(Of Control)(f, "txtResults").Text.Contains("založeno 2"))
+        Finally
+            f.Close()
+            f.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnUnknownSyncUserIsNotRegistered()
+        Dim c As New Core.IxlezaSyncManagerConfiguration(-1)
+        c.ConnectionSetting.Server = StandInConnectFile.Server : c.ConnectionSetting.Database = StandInConnectFile.Database
+        c.ConnectionSetting.User = StandInConnectFile.Login : c.ConnectionSetting.Pwd = StandInConnectFile.Password
+        c.ConnectionSetting.SyncServerLogin = "nobody" : c.ConnectionSetting.SyncServerPwd = "sync"
+        Assert.Equal(-1, New Core.IxlezaSyncManager(c).VerifyUser())
+        c.ConnectionSetting.SyncServerLogin = "sync"
+        Assert.Equal(1, New Core.IxlezaSyncManager(c).VerifyUser())
+        c.ConnectionSetting.SyncServerPwd = ""
+        Assert.Equal(-4, New Core.IxlezaSyncManager(c).VerifyUser())
+    End Sub
+
+End Class
