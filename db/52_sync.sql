@@ -36,5 +36,6 @@ CREATE TABLE SYSTEM_Kontakty_AllowSupplier (
 )
 GO
 
-ALTER TABLE SYSTEM_Kontakty ADD JeDodavatel_Zbozi int NULL;
+-- Partner.Nazev (038) names a partner from these columns.
+ALTER TABLE SYSTEM_Kontakty ADD JeDodavatel_Zbozi int NULL, FormaPravOsoby int NULL, TitulPredJmenem nvarchar(50) NULL, KrestniJmeno nvarchar(100) NULL, Prijmeni nvarchar(100) NULL, TitulZaJmenem nvarchar(50) NULL, Pridomek nvarchar(100) NULL;
 GO
