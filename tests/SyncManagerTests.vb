@@ -50,7 +50,7 @@ Public Class SyncManagerTests
         Value("UPDATE GLOBAL_CentralSyncConfiguration SET IsDefault=0")
     End Sub
 
-    <Fact(Skip:="Unfinished: on the first run the form's Load failed on Partner.Nazev (columns now added in db/52_sync.sql) and lstDodavatele was not found; not yet rerun.")>
+    <Fact>
     Public Sub StartTakesTheCentralSuppliersProductsOver()
         Dim Tag As String = Guid.NewGuid.ToString("N").Substring(0, 8)
         Dim Central As Integer = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel_Zbozi, JeDodavatel_Zkratka) VALUES (@p0, 1, @p1); SELECT SCOPE_IDENTITY()", "Centrální " & Tag, "C" & Tag))
