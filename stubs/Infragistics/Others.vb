@@ -512,6 +512,9 @@ Namespace Infragistics.Win.UltraWinListView
     Public Enum CheckBoxStyle
         None = 0 : CheckBox : TriStateCheckBox
     End Enum
+    Public Enum SelectionType
+        [Default] = 0 : None : [Single] : Extended
+    End Enum
     Public Class UltraListViewColumnBase
         Friend Shown As ColumnHeader
         Private _text As String = ""
@@ -527,6 +530,7 @@ Namespace Infragistics.Win.UltraWinListView
         End Property
         Public Property Width As Integer = 100
         Public Property Visible As Boolean = True
+        Public Property VisiblePositionInDetailsView As Integer
         Public Property DataType As Type
         Public Property Format As String
         Public Property Tag As Object
@@ -541,6 +545,7 @@ Namespace Infragistics.Win.UltraWinListView
         End Sub
         Public Sub New(key As String)
             Me.Key = key
+            Me.Text = key
         End Sub
     End Class
     ''' <summary>A sub-item: the cell of an item in a sub-item column, reached by the column's key.</summary>
@@ -606,6 +611,12 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub New(value As Object, subItems As Object())
             Me.New()
             Me.Value = value
+        End Sub
+        ''' <summary>An item with its key; the key is also its text until Value is set.</summary>
+        Public Sub New(key As String)
+            Me.New()
+            Me.Key = key
+            Me.Text = key
         End Sub
         Public Property Key As String
             Get
@@ -704,6 +715,14 @@ Namespace Infragistics.Win.UltraWinListView
     End Class
     Public Class ItemSelectionChangedEventArgs : Inherits EventArgs
     End Class
+    Public Class ItemCheckStateChangingEventArgs : Inherits CancelEventArgs
+        Public Sub New(item As UltraListViewItem, newValue As CheckState)
+            Me.Item = item
+            Me.NewValue = newValue
+        End Sub
+        Public ReadOnly Property Item As UltraListViewItem
+        Public ReadOnly Property NewValue As CheckState
+    End Class
     Public Class ItemActivatedEventArgs : Inherits EventArgs
         Public Sub New(item As UltraListViewItem)
             Me.Item = item
@@ -717,6 +736,8 @@ Namespace Infragistics.Win.UltraWinListView
         Public ReadOnly Property Item As UltraListViewItem
     End Class
     Public Class ItemSettings
+        Public Property HideSelection As Boolean
+        Public Property SelectionType As SelectionType
         Public Property HotTracking As Boolean
         Public Property Appearance As New Appearance
         Public Property SelectedAppearance As New Appearance
@@ -751,6 +772,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Shadows Event ItemSelectionChanged As EventHandler(Of ItemSelectionChangedEventArgs)
         Public Event ItemDoubleClick As EventHandler(Of ItemDoubleClickEventArgs)
         Public Event ItemActivated As EventHandler(Of ItemActivatedEventArgs)
+        Public Event ItemCheckStateChanging As EventHandler(Of ItemCheckStateChangingEventArgs)
         Public Sub New()
             Items = New ItemsCollection(MyBase.Items)
             SelectedItems = New SelectedItemsCollection(MyBase.SelectedItems)
@@ -827,6 +849,12 @@ Namespace Infragistics.Win.UltraWinListView
             RaiseEvent ItemSelectionChanging(Me, New ItemSelectionChangingEventArgs)
             MyBase.OnItemSelectionChanged(e)
             RaiseEvent ItemSelectionChanged(Me, New ItemSelectionChangedEventArgs)
+        End Sub
+        Protected Overrides Sub OnItemCheck(e As ItemCheckEventArgs)
+            Dim a As New ItemCheckStateChangingEventArgs(CType(MyBase.Items(e.Index), UltraListViewItem), e.NewValue)
+            RaiseEvent ItemCheckStateChanging(Me, a)
+            If a.Cancel Then e.NewValue = e.CurrentValue
+            MyBase.OnItemCheck(e)
         End Sub
         Protected Overrides Sub OnDoubleClick(e As EventArgs)
             MyBase.OnDoubleClick(e)

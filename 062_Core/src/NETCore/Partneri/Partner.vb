@@ -71,5 +71,20 @@ Public Class Partner
         End Try
     End Function
 
+    ''' <summary>
+    ''' Zkratka dodavatele (SYSTEM_Kontakty.JeDodavatel_Zkratka); prazdna, kdyz partner neni.
+    ''' </summary>
+    Public Shared ReadOnly Property ZkratkaDodavatele(ByVal ID As Integer) As String
+        Get
+            Dim cm As New SqlCommand("SELECT JeDodavatel_Zkratka FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                Return Trim(cm.ExecuteScalar & "")
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+    End Property
+
 End Class
 End Namespace
