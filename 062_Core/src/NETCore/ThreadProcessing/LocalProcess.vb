@@ -86,7 +86,7 @@ Public Class LocalProcess
 
     Private Sub bw_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles bw.RunWorkerCompleted
         If e.Error IsNot Nothing Then
-            UI.ErrorHandler.HandleErr(e.Error, System.Reflection.MethodBase.GetCurrentMethod())
+            NETCore.UI.ErrorHandler.HandleErr(e.Error, System.Reflection.MethodBase.GetCurrentMethod())
             RaiseEvent JustDoWorkCompleted(Nothing, True)
         ElseIf e.Cancelled Then
             RaiseEvent JustDoWorkCompleted(Nothing, True)

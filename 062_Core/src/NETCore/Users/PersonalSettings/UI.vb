@@ -38,5 +38,37 @@ Public Class UI
             End If
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Zmena hesla prihlaseneho uzivatele: stare heslo, nove heslo a jeho potvrzeni. Nove heslo
+    ''' se zapise do jeho uctu (UZIVATELE_Ucty.Heslo) tak, jak jej porovnava prihlaseni (013).
+    ''' </summary>
+    Public Shared Sub ShowPasswordChanger()
+        Dim Hodnoty As Dictionary(Of String, Object) = EditorZaznamu.Upravit(Nothing, "Změna hesla", New List(Of EditorZaznamu.Pole) From {
+            New EditorZaznamu.Pole("HesloStare", "Současné heslo", EditorZaznamu.TypPole.Heslo),
+            New EditorZaznamu.Pole("HesloNove", "Nové heslo", EditorZaznamu.TypPole.Heslo),
+            New EditorZaznamu.Pole("HesloPotvrzeni", "Potvrzení hesla", EditorZaznamu.TypPole.Heslo)}, Nothing)
+        If Hodnoty Is Nothing Then Exit Sub
+        Dim Nove As String = CStr(Hodnoty("HesloNove"))
+        Dim Chyba As String = ""
+        Dim cm As New SqlCommand("SELECT Heslo FROM UZIVATELE_Ucty WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", Core.CurrentConnection.mdCurrent.User.IDAccount)
+            If Trim(cm.ExecuteScalar & "") <> CStr(Hodnoty("HesloStare")) Then
+                Chyba = "Současné heslo není správné."
+            ElseIf Trim(Nove).Length = 0 OrElse Trim(Nove) <> Nove Then
+                Chyba = "Nové heslo nesmí být prázdné ani začínat či končit mezerou."
+            ElseIf Nove <> CStr(Hodnoty("HesloPotvrzeni")) Then
+                Chyba = "Nové heslo a jeho potvrzení se liší."
+            Else
+                cm.CommandText = "UPDATE UZIVATELE_Ucty SET Heslo=@Heslo WHERE ID=@ID"
+                cm.Parameters.AddWithValue("@Heslo", Nove)
+                cm.ExecuteNonQuery()
+            End If
+        Finally
+            Database.Close(cm)
+        End Try
+        Ixleza.Controls.UI.MsgboxTranslated(If(Chyba = "", "Heslo bylo změněno.", Chyba), If(Chyba = "", MsgBoxStyle.Information, MsgBoxStyle.Exclamation), "Změna hesla", "")
+    End Sub
 End Class
 End Namespace

@@ -1,0 +1,169 @@
+''' <summary>
+''' Seznam zaznamu jedne tabulky: titulek s hledanim (IxlezaCaption) nad mrizkou (IxleZaGrid) a
+''' tlacitka Nový, Upravit, Odstranit. Potomek dodava dotaz seznamu (sloupec ID), pole editoru
+''' (EditorZaznamu), zapis a odstraneni; bez poli editoru seznam jen zobrazuje a hleda.
+''' </summary>
+Public MustInherit Class SeznamTabulkyForm
+    Inherits Ixleza.Controls.IForm
+
+    Public WithEvents IxlezaCaption1 As New IxlezaCaption
+    Public WithEvents Grd As New IxleZaGrid
+    Protected ReadOnly Nastroje As New ToolStrip With {.Name = "Nastroje", .GripStyle = ToolStripGripStyle.Hidden}
+    Protected WithEvents BtnNovy As New ToolStripButton("Nový") With {.Name = "BtnNovy"}
+    Protected WithEvents BtnUpravit As New ToolStripButton("Upravit") With {.Name = "BtnUpravit"}
+    Protected WithEvents BtnOdstranit As New ToolStripButton("Odstranit") With {.Name = "BtnOdstranit"}
+
+    Protected Sub New(ByVal Titulek As String)
+        MyBase.New()
+        Me.Text = Titulek
+        Me.Name = Me.GetType.Name
+        Me.ClientSize = New Size(800, 500)
+        IxlezaCaption1.Name = "IxlezaCaption1"
+        IxlezaCaption1.Caption = Titulek
+        IxlezaCaption1.Dock = DockStyle.Top
+        IxlezaCaption1.ViewDate = False
+        IxlezaCaption1.NavigatedGrid = Grd
+        Grd.Name = "Grd"
+        Grd.Dock = DockStyle.Fill
+        Nastroje.Items.AddRange(New ToolStripItem() {BtnNovy, BtnUpravit, BtnOdstranit})
+        Me.Controls.Add(Grd)
+        Me.Controls.Add(Nastroje)
+        Me.Controls.Add(IxlezaCaption1)
+    End Sub
+
+#Region "Co dodava potomek"
+    ''' <summary>SELECT seznamu se sloupcem ID, bez ORDER BY (hledani jej obali).</summary>
+    Protected MustOverride Function Dotaz() As String
+
+    ''' <summary>Razeni seznamu (ORDER BY nad vysledkem hledani).</summary>
+    Protected Overridable ReadOnly Property Razeni As String
+        Get
+            Return "ID"
+        End Get
+    End Property
+
+    ''' <summary>Pole editoru; Nothing = seznam bez pridavani a upravy.</summary>
+    Protected Overridable Function Pole() As List(Of EditorZaznamu.Pole)
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Zapise hodnoty editoru; ID 0 je novy zaznam. Vraci False, kdyz hodnoty neprosly (hlaseni
+    ''' uz ukazal).
+    ''' </summary>
+    Protected Overridable Function Ulozit(ByVal ID As Integer, ByVal Hodnoty As Dictionary(Of String, Object)) As Boolean
+        Return False
+    End Function
+
+    ''' <summary>Odstrani zaznam (po potvrzeni uzivatelem).</summary>
+    Protected Overridable Sub Odstranit(ByVal ID As Integer)
+    End Sub
+
+    ''' <summary>Lze odstranovat zaznamy.</summary>
+    Protected Overridable ReadOnly Property LzeOdstranit As Boolean
+        Get
+            Return Pole() IsNot Nothing
+        End Get
+    End Property
+#End Region
+
+    Private Sub Me_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        BtnNovy.Visible = Pole() IsNot Nothing
+        BtnUpravit.Visible = BtnNovy.Visible
+        BtnOdstranit.Visible = LzeOdstranit
+        Nacist()
+    End Sub
+
+    ''' <summary>Nacte seznam znovu s hledanym textem a obdobim titulku.</summary>
+    Public Sub Nacist()
+        Grd.LoadData("SELECT * FROM (" & IxlezaCaption1.SQL_GetDateQry(IxlezaCaption1.SQL_GetTextQry(Dotaz())) & ") DTBLORDER ORDER BY " & Razeni)
+    End Sub
+
+    ''' <summary>Novy zaznam z prazdneho editoru.</summary>
+    Public Sub Novy()
+        If Pole() Is Nothing Then Exit Sub
+        Zapsat(0, New Dictionary(Of String, Object))
+    End Sub
+
+    ''' <summary>Uprava vybraneho zaznamu; editor ukaze jeho hodnoty ze seznamu.</summary>
+    Public Sub Upravit()
+        Dim ID As Integer = Grd.SelectedID
+        If ID = 0 OrElse Pole() Is Nothing Then Exit Sub
+        Dim Puvodni As New Dictionary(Of String, Object)
+        Dim Radky() As DataRow = Grd.iDataSet.Tables(0).Select("ID=" & ID)
+        If Radky.Length > 0 Then
+            For Each c As DataColumn In Radky(0).Table.Columns
+                Puvodni(c.ColumnName) = Radky(0)(c)
+            Next
+        End If
+        Zapsat(ID, Puvodni)
+    End Sub
+
+    Private Sub Zapsat(ByVal ID As Integer, ByVal Puvodni As Dictionary(Of String, Object))
+        Dim h As Dictionary(Of String, Object) = EditorZaznamu.Upravit(Me, Me.Text, Pole(), Puvodni)
+        If h Is Nothing Then Exit Sub
+        Try
+            If Not Ulozit(ID, h) Then Exit Sub
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+        End Try
+        Nacist()
+    End Sub
+
+    ''' <summary>Po potvrzeni odstrani vybrany zaznam.</summary>
+    Public Sub OdstranitVybrany()
+        Dim ID As Integer = Grd.SelectedID
+        If ID = 0 OrElse Not LzeOdstranit Then Exit Sub
+        If Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit vybraný záznam?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Me.Text, "") <> MsgBoxResult.Yes Then Exit Sub
+        Try
+            Odstranit(ID)
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+        End Try
+        Nacist()
+    End Sub
+
+    ''' <summary>Provede prikaz s parametry @p0, @p1 ... a vrati prvni hodnotu vysledku.</summary>
+    Protected Shared Function Prikaz(ByVal Sql As String, ParamArray Hodnoty() As Object) As Object
+        Dim cm As New SqlCommand(Sql, NETCore.Database.Connection)
+        Try
+            For i As Integer = 0 To Hodnoty.Length - 1
+                cm.Parameters.AddWithValue("@p" & i, If(Hodnoty(i), DBNull.Value))
+            Next
+            Return cm.ExecuteScalar()
+        Finally
+            NETCore.Database.Close(cm)
+        End Try
+    End Function
+
+#Region "Ovladani"
+    Private Sub IxlezaCaption1_OnSearch() Handles IxlezaCaption1.OnSearch
+        Nacist()
+    End Sub
+
+    Private Sub Grd_OnEdit() Handles Grd.OnEdit
+        Upravit()
+    End Sub
+
+    Private Sub Grd_OnDelete() Handles Grd.OnDelete
+        OdstranitVybrany()
+    End Sub
+
+    Private Sub Grd_OnAddClick() Handles Grd.OnAddClick
+        Novy()
+    End Sub
+
+    Private Sub BtnNovy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnNovy.Click
+        Novy()
+    End Sub
+
+    Private Sub BtnUpravit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnUpravit.Click
+        Upravit()
+    End Sub
+
+    Private Sub BtnOdstranit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnOdstranit.Click
+        OdstranitVybrany()
+    End Sub
+#End Region
+
+End Class

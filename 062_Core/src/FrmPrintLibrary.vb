@@ -1,0 +1,63 @@
+''' <summary>
+''' Knihovna tiskopisu (PRINT_Report, jak je nabizi Core.Printing.UI a nastaveni tisku): nazev,
+''' skupina tiskopisu, poradi, vychozi tiskarna a pocet kopii.
+''' </summary>
+Public Class FrmPrintLibrary
+    Inherits SeznamTabulkyForm
+
+    Public Sub New()
+        MyBase.New("Tiskové sestavy")
+        IxlezaCaption1.AddSearchColumn("Název", "Nazev")
+        IxlezaCaption1.AddSearchColumn("Tiskárna", "Default_Printer")
+    End Sub
+
+    Protected Overrides Function Dotaz() As String
+        Return "SELECT ID, ID_Skupina, Nazev, SortIndex, Default_Printer, Copies FROM PRINT_Report"
+    End Function
+
+    Protected Overrides ReadOnly Property Razeni As String
+        Get
+            Return "ID_Skupina, SortIndex, ID"
+        End Get
+    End Property
+
+    Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
+        Return New List(Of EditorZaznamu.Pole) From {
+            New EditorZaznamu.Pole("Nazev", "Název"),
+            New EditorZaznamu.Pole("ID_Skupina", "Skupina", EditorZaznamu.TypPole.Cislo),
+            New EditorZaznamu.Pole("SortIndex", "Pořadí", EditorZaznamu.TypPole.Cislo),
+            New EditorZaznamu.Pole("Default_Printer", "Tiskárna"),
+            New EditorZaznamu.Pole("Copies", "Počet kopií", EditorZaznamu.TypPole.Cislo)}
+    End Function
+
+    Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
+        If h("Nazev") Is DBNull.Value Then
+            Ixleza.Controls.UI.MsgboxTranslated("Není zadán název tiskopisu.", MsgBoxStyle.Exclamation, Me.Text, "")
+            Return False
+        End If
+        If ID = 0 Then
+            Prikaz("INSERT INTO PRINT_Report (Nazev, ID_Skupina, SortIndex, Default_Printer, Copies) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                   h("Nazev"), h("ID_Skupina"), h("SortIndex"), h("Default_Printer"), h("Copies"))
+        Else
+            Prikaz("UPDATE PRINT_Report SET Nazev=@p0, ID_Skupina=@p1, SortIndex=@p2, Default_Printer=@p3, Copies=@p4 WHERE ID=@p5",
+                   h("Nazev"), h("ID_Skupina"), h("SortIndex"), h("Default_Printer"), h("Copies"), ID)
+        End If
+        Return True
+    End Function
+
+    Protected Overrides Sub Odstranit(ByVal ID As Integer)
+        Prikaz("DELETE FROM PRINT_Report WHERE ID=@p0", ID)
+    End Sub
+
+    Private Sub Grd_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles Grd.InitializeLayout
+        With e.Layout.Bands(0)
+            .Columns("ID").Hidden = True
+            .Columns("ID_Skupina").Header.Caption = "Skupina"
+            .Columns("Nazev").Header.Caption = "Název"
+            .Columns("SortIndex").Header.Caption = "Pořadí"
+            .Columns("Default_Printer").Header.Caption = "Tiskárna"
+            .Columns("Copies").Header.Caption = "Kopií"
+        End With
+    End Sub
+
+End Class

@@ -1,0 +1,44 @@
+Namespace NETCore.ChangeLog
+''' <summary>
+''' Zaznam zmen (SYSTEM_ChangeLog): kdy, kdo, u jakeho zaznamu (druh a ID) a co se zmenilo
+''' (popis, puvodni a nova hodnota). Seznam se jen prohlizi a hleda v textu a obdobi.
+''' </summary>
+Public Class frmChangeLog
+    Inherits SeznamTabulkyForm
+
+    Public Sub New()
+        MyBase.New("Záznam změn")
+        IxlezaCaption1.ViewDate = True
+        IxlezaCaption1.AddSearchColumn("Popis", "Popis")
+        IxlezaCaption1.AddSearchColumn("Uživatel", "Uzivatel")
+        IxlezaCaption1.AddSearchColumn("Původní hodnota", "OldValue")
+        IxlezaCaption1.AddSearchColumn("Nová hodnota", "NewValue")
+        IxlezaCaption1.AddDateColumn("Datum", "Datum")
+    End Sub
+
+    Protected Overrides Function Dotaz() As String
+        Return "SELECT L.ID, L.Datum, U.Uzivatel, L.RecordType, L.ID_Record, L.ChangeType, L.Popis, L.OldValue, L.NewValue " &
+               "FROM SYSTEM_ChangeLog L LEFT JOIN std_Uzivatele U ON U.ID=L.ID_Uzivatel"
+    End Function
+
+    Protected Overrides ReadOnly Property Razeni As String
+        Get
+            Return "ID DESC"
+        End Get
+    End Property
+
+    Private Sub Grd_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles Grd.InitializeLayout
+        With e.Layout.Bands(0)
+            .Columns("ID").Hidden = True
+            .Columns("Datum").Format = "dd.MM.yyyy HH:mm"
+            .Columns("Uzivatel").Header.Caption = "Uživatel"
+            .Columns("RecordType").Header.Caption = "Druh záznamu"
+            .Columns("ID_Record").Header.Caption = "Záznam"
+            .Columns("ChangeType").Header.Caption = "Změna"
+            .Columns("OldValue").Header.Caption = "Původní hodnota"
+            .Columns("NewValue").Header.Caption = "Nová hodnota"
+        End With
+    End Sub
+
+End Class
+End Namespace
