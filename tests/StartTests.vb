@@ -119,7 +119,7 @@ Public Class StartTests
     ''' refusal shows a message and keeps the dialog open: the message is closed, what the dialog
     ''' did is noted and the dialog is cancelled.
     ''' </summary>
-    Private Class DialogDriver
+    Friend Class DialogDriver
         Private ReadOnly Name As String
         Private ReadOnly Password As String
         Private Step_ As Integer = 0
