@@ -152,7 +152,10 @@ Public Class CoreSpravaTests
         Assert.Equal(LoginResponseTypes.AccesDenied, New StartTests.DialogDriver("jnovak", "start1").Run().Response)
     End Sub
 
-    ''' <summary>A wrong current password or a confirmation that differs changes nothing.</summary>
+    ''' <summary>
+    ''' A wrong current password, a confirmation that differs or a password 013's login cannot match
+    ''' changes nothing.
+    ''' </summary>
     <Fact>
     Public Sub PasswordChange_NeedsTheCurrentPasswordAndAMatchingConfirmation()
         Dim Shown = Dialogs(Sub() Core.NETCore.Users.PersonalSettings.UI.ShowPasswordChanger(),
@@ -161,6 +164,13 @@ Public Class CoreSpravaTests
         Shown = Dialogs(Sub() Core.NETCore.Users.PersonalSettings.UI.ShowPasswordChanger(),
                         Fill("HesloStare", "admin", "HesloNove", "x1", "HesloPotvrzeni", "x2"), Answer(DialogResult.OK))
         Assert.Contains("Nové heslo a jeho potvrzení se liší.", Shown(1))
+        ' 013 compares the typed password (at most 30 characters) with the stored one trimmed.
+        Shown = Dialogs(Sub() Core.NETCore.Users.PersonalSettings.UI.ShowPasswordChanger(),
+                        Fill("HesloStare", "admin", "HesloNove", "x1 ", "HesloPotvrzeni", "x1 "), Answer(DialogResult.OK))
+        Assert.Contains("nesmí být prázdné ani začínat či končit mezerou", Shown(1))
+        Shown = Dialogs(Sub() Core.NETCore.Users.PersonalSettings.UI.ShowPasswordChanger(),
+                        Fill("HesloStare", "admin", "HesloNove", New String("x"c, 31), "HesloPotvrzeni", New String("x"c, 31)), Answer(DialogResult.OK))
+        Assert.Contains("nejvýše 30 znaků", Shown(1))
         Assert.Equal("admin", Exec("SELECT Heslo FROM UZIVATELE_Ucty WHERE ID=2"))
     End Sub
 

@@ -41,7 +41,8 @@ Public Class frmUsersList
 
     ''' <summary>
     ''' Prihlasovaci jmeno je povinne a jedinecne (prihlaseni hleda ucet podle nej); heslo je
-    ''' povinne u noveho uzivatele, u upraveneho prazdne heslo zustava beze zmeny.
+    ''' povinne u noveho uzivatele (a takove, jake prihlaseni prijme), u upraveneho prazdne heslo
+    ''' zustava beze zmeny.
     ''' </summary>
     Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
         Dim Login As String = h("Login") & ""
@@ -54,8 +55,8 @@ Public Class frmUsersList
             Ixleza.Controls.UI.MsgboxTranslated("Přihlašovací jméno " & Login & " již používá jiný účet.", MsgBoxStyle.Exclamation, Me.Text, "")
             Return False
         End If
-        If ID = 0 AndAlso Heslo = "" Then
-            Ixleza.Controls.UI.MsgboxTranslated("Není zadáno heslo uživatele.", MsgBoxStyle.Exclamation, Me.Text, "")
+        If (ID = 0 OrElse Heslo <> "") AndAlso PersonalSettings.UI.ChybaHesla(Heslo) <> "" Then
+            Ixleza.Controls.UI.MsgboxTranslated(PersonalSettings.UI.ChybaHesla(Heslo), MsgBoxStyle.Exclamation, Me.Text, "")
             Return False
         End If
         If ID = 0 Then

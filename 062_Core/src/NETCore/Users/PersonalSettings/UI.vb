@@ -56,8 +56,8 @@ Public Class UI
             cm.Parameters.AddWithValue("@ID", Core.CurrentConnection.mdCurrent.User.IDAccount)
             If Trim(cm.ExecuteScalar & "") <> CStr(Hodnoty("HesloStare")) Then
                 Chyba = "Současné heslo není správné."
-            ElseIf Trim(Nove).Length = 0 OrElse Trim(Nove) <> Nove Then
-                Chyba = "Nové heslo nesmí být prázdné ani začínat či končit mezerou."
+            ElseIf ChybaHesla(Nove) <> "" Then
+                Chyba = ChybaHesla(Nove)
             ElseIf Nove <> CStr(Hodnoty("HesloPotvrzeni")) Then
                 Chyba = "Nové heslo a jeho potvrzení se liší."
             Else
@@ -70,5 +70,15 @@ Public Class UI
         End Try
         Ixleza.Controls.UI.MsgboxTranslated(If(Chyba = "", "Heslo bylo změněno.", Chyba), If(Chyba = "", MsgBoxStyle.Information, MsgBoxStyle.Exclamation), "Změna hesla", "")
     End Sub
+
+    ''' <summary>
+    ''' Prihlaseni (013) porovnava napsane heslo (nejvyse 30 znaku) s ulozenym bez okrajovych mezer;
+    ''' heslo, ktere se tak neshoduje, nebo prazdne vrati popis chyby, jinak "".
+    ''' </summary>
+    Friend Shared Function ChybaHesla(ByVal Heslo As String) As String
+        If Trim(Heslo).Length = 0 OrElse Trim(Heslo) <> Heslo Then Return "Heslo nesmí být prázdné ani začínat či končit mezerou."
+        If Heslo.Length > 30 Then Return "Heslo může mít nejvýše 30 znaků."
+        Return ""
+    End Function
 End Class
 End Namespace
