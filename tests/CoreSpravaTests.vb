@@ -329,7 +329,10 @@ Public Class CoreSpravaTests
         Assert.Contains("Uživatel: Admin", Text)
     End Sub
 
-    ''' <summary>ProcessManager: a server process shows with its task; ending it removes it.</summary>
+    ''' <summary>
+    ''' ProcessManager: a server process shows with its task; ending it removes it, also from the
+    ''' application's ProcessManager.
+    ''' </summary>
     <Fact>
     Public Sub ProcessManager_ListsServerProcessesAndEndsOne()
         Uklid.Add("DELETE FROM GLOBAL_Tasks WHERE Popis=N'Import ceníku'")
@@ -340,9 +343,12 @@ Public Class CoreSpravaTests
         Application.DoEvents()
         Using F = Application.OpenForms.OfType(Of Core.NETCore.ThreadProcessing.frmProcessManager).Single
             Assert.Equal("Import ceníku", Row(F, "ID", IDProcess).Cells("Uloha").Value)
+            Dim Manager = Core.NETCore.ThreadProcessing.ProcessManagerHolder.ActiveProcessManager
+            Assert.Contains(IDProcess, Manager.RemoteProcesses)
             SelectRow(F, "ID", IDProcess)
             Dialogs(Sub() Click(F, "BtnOdstranit"), Answer(DialogResult.Yes))
             Assert.Null(Row(F, "ID", IDProcess))
+            Assert.DoesNotContain(IDProcess, Manager.RemoteProcesses)
         End Using
     End Sub
 

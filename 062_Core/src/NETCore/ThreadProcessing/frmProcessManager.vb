@@ -1,7 +1,8 @@
 Namespace NETCore.ThreadProcessing
 ''' <summary>
 ''' Procesy bezici na serveru (_Sysevents_Processes, jak je sleduje ProcessManager): kdy proces
-''' zacal a kterou ulohu (GLOBAL_Tasks) vykonava. Ukonceny proces se ze seznamu odstrani.
+''' zacal a kterou ulohu (GLOBAL_Tasks) vykonava. Ukonceny proces se ze seznamu odstrani a
+''' ProcessManager aplikace to ohlasi (OnRemoteProcessStateChange).
 ''' </summary>
 Public Class frmProcessManager
     Inherits SeznamTabulkyForm
@@ -22,8 +23,14 @@ Public Class frmProcessManager
         End Get
     End Property
 
+    ''' <summary>ProcessManager aplikace nacte procesy s oknem a po kazdem ukonceni znovu.</summary>
+    Private Sub Me_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        ProcessManagerHolder.ActiveProcessManager.RefreshRemoteProcesses()
+    End Sub
+
     Protected Overrides Sub Odstranit(ByVal ID As Integer)
         Prikaz("DELETE FROM _Sysevents_Processes WHERE ID=@p0", ID)
+        ProcessManagerHolder.ActiveProcessManager.RefreshRemoteProcesses()
     End Sub
 
     Private Sub Grd_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles Grd.InitializeLayout
