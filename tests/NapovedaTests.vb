@@ -148,6 +148,46 @@ Public Class NapovedaTests
         Assert.NotNull(Scalar("SELECT ID FROM OBROLIN_PrintSpooler WHERE ReportQry=@N", "{Print_Smernice.ID_Trida} = 1100101"))
     End Sub
 
+    <Fact>
+    Public Sub PreviewShowsTheClassesDirectivesAndSettingsKeepTheCopies()
+        Dim Name = Unique("Směrnice náhledu")
+        Dim ID = CInt(Scalar("INSERT INTO SMERNICE (Nazev, ID_Parent, ID_Vrstva, Kod) VALUES (@N, 1100101, 1, N'T'); SELECT SCOPE_IDENTITY()", Name))
+        Dim IDReport = CInt(Scalar("SELECT ID FROM PRINT_Report WHERE ID_Skupina=27 AND Nazev=@N", "Směrnice"))
+        Try
+            Using Frm = OpenScreen()
+                RunWithDialogs(Sub() ClickTool(Frm, "Tisk"),
+                    Function(d)
+                        If Not TypeOf d Is IxleZa.Napoveda.Tisk_Smernice Then Return False
+                        ' By class: the first class (1100101) is chosen.
+                        Ctl(Of ComboBox)(d, "cboTiskPodle").SelectedIndex = 1
+                        Ctl(Of Button)(d, "BtnNahled").PerformClick()
+                        ' The settings dialog opens after this step, so the next step can fill it in.
+                        d.BeginInvoke(New MethodInvoker(Sub()
+                                                            Ctl(Of Button)(d, "BtnSeting").PerformClick()
+                                                            d.Close()
+                                                        End Sub))
+                        Return True
+                    End Function,
+                    Function(d)
+                        ' The print form's settings: three copies, saved.
+                        Ctl(Of NumericUpDown)(d, "Kopie").Value = 3
+                        d.AcceptButton.PerformClick()
+                        Return True
+                    End Function)
+            End Using
+            Dim Preview = Application.OpenForms.Cast(Of Form).Last(Function(x) x.Text = "Smernice")
+            Dim Viewer = Preview.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer).Single
+            Dim Rows = DirectCast(Viewer.Grid.DataSource, DataTable).Rows.Cast(Of DataRow)
+            Assert.Contains(Name, Rows.Select(Function(r) CStr(r("Nazev"))))
+            Assert.All(Rows, Sub(r) Assert.Equal(1100101, CInt(r("ID_Trida"))))
+            Preview.Close()
+            Assert.Equal(3, CInt(Scalar("SELECT Copies FROM PRINT_Report WHERE ID=@N", IDReport)))
+        Finally
+            Scalar("DELETE SMERNICE WHERE ID=@N", ID)
+            Scalar("UPDATE PRINT_Report SET Copies=1 WHERE ID=@N", IDReport)
+        End Try
+    End Sub
+
 #Region "Helpers"
     ''' <summary>A name no earlier run has used.</summary>
     Private Shared Function Unique(Name As String) As String

@@ -448,7 +448,7 @@ Namespace Infragistics.Win.UltraWinTree
             HideSelection = False
         End Sub
         Public Shadows ReadOnly Property Nodes As TreeNodesCollection
-        Public ReadOnly Property Override As New NodeOverride
+        Public Property Override As New NodeOverride
         Public ReadOnly Property ColumnSettings As New UltraTreeColumnSettings
         Public ReadOnly Property ControlUIElement As New UIElement
         Public Property Appearance As New Appearance

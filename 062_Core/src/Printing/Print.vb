@@ -21,10 +21,17 @@ Public Module Print
     End Function
 
     ''' <summary>
-    ''' Nahled sestavy ukazuje prohlizec tiskovych sestav, ktery v teto instalaci neni.
+    ''' Nahled tiskopisu DocID s vyberem Qry (vzorec vyberu zaznamu sestavy) v okne prohlizece.
     ''' </summary>
     Public Sub NahledTisk(ByVal DocID As Integer, ByVal Qry As String, Optional ByVal Qry2 As String = "", Optional ByVal Qry3 As String = "", Optional ByVal Qry4 As String = "", Optional ByVal Qry5 As String = "", Optional ByVal Printer As String = "", Optional ByVal Type As QryType = QryType.Report, Optional ByVal DocName As String = "")
-        Throw New NotSupportedException("Náhled tiskopisu " & DocID & " (" & DocName & ") ukazuje prohlížeč tiskových sestav, který zde není.")
+        Dim Report = IO.GetReport(DocID)
+        Report.RecordSelectionFormula = Qry
+        Dim Viewer As New CrystalDecisions.Windows.Forms.CrystalReportViewer With {.Dock = DockStyle.Fill}
+        Dim F As New Form With {.Text = DocName, .Width = 800, .Height = 600}
+        F.Controls.Add(Viewer)
+        Viewer.ReportSource = Report
+        AddHandler F.FormClosed, Sub() Report.Close()
+        F.Show()
     End Sub
 
 End Module

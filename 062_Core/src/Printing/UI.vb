@@ -79,11 +79,36 @@ Public Module UI
     End Sub
 
     ''' <summary>
-    ''' Nastaveni tiskopisu (tiskarna, kopie, kvalita, zdroj papiru) upravuje sprava tiskovych
-    ''' sestav, ktera v teto instalaci neni.
+    ''' Nastaveni tiskopisu IDReport (tiskarna, pocet kopii, kvalita a zdroj papiru) v dialogu;
+    ''' OK ho ulozi do jeho radku v PRINT_Report, odkud ho cte SettingForPrint.DocumentSetting.
     ''' </summary>
     Public Sub EditReportSeting(ByVal IDReport As Integer)
-        Throw New NotSupportedException("Nastavení tiskopisu " & IDReport & " upravuje správa tiskových sestav, která zde není.")
+        Dim S = Global.Core.Setting.SettingForPrint.DocumentSetting(IDReport)
+        Dim F As New Form With {.Text = S.DocName, .Width = 360, .Height = 220, .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent}
+        Dim Tiskarna As New UltraComboEditor With {.Name = "Tiskarna", .Top = 10, .Left = 10, .Width = 320}
+        Dim Kopie As New NumericUpDown With {.Name = "Kopie", .Top = 40, .Left = 10, .Minimum = 1, .Maximum = 999, .Value = Math.Max(1, S.Copies)}
+        Dim Kvalita As New UltraComboEditor With {.Name = "Kvalita", .Top = 70, .Left = 10, .Width = 320}
+        Dim Zdroj As New UltraComboEditor With {.Name = "Zdroj", .Top = 100, .Left = 10, .Width = 320}
+        Dim OK As New Button With {.Text = "OK", .Top = 140, .Left = 170, .DialogResult = DialogResult.OK}
+        Dim Storno As New Button With {.Text = "Storno", .Top = 140, .Left = 255, .DialogResult = DialogResult.Cancel}
+        F.Controls.AddRange({Tiskarna, Kopie, Kvalita, Zdroj, OK, Storno})
+        F.AcceptButton = OK
+        F.CancelButton = Storno
+        GetList_Printers(Tiskarna, S.Printer)
+        GetList_Quality(Kvalita, CType(CInt(Val(S.Quality)), Quality))
+        GetList_PaperSource(Zdroj, CType(CInt(Val(S.PaperSource)), PrintPaperSource))
+        If F.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim cm As New SqlCommand("UPDATE PRINT_Report SET Default_Printer=@Printer, Copies=@Copies, Quality=@Quality, PaperSource=@PaperSource WHERE ID=@ID", Global.Core.NETCore.Database.Connection)
+        cm.Parameters.AddWithValue("@Printer", If(Tiskarna.Value, "") & "")
+        cm.Parameters.AddWithValue("@Copies", CInt(Kopie.Value))
+        cm.Parameters.AddWithValue("@Quality", If(Kvalita.Value, "") & "")
+        cm.Parameters.AddWithValue("@PaperSource", If(Zdroj.Value, "") & "")
+        cm.Parameters.AddWithValue("@ID", IDReport)
+        Try
+            cm.ExecuteNonQuery()
+        Finally
+            Global.Core.NETCore.Database.Close(cm)
+        End Try
     End Sub
 
     Private Sub FillEnum(ByVal Combo As UltraComboEditor, ByVal EnumType As Type, ByVal Selected As Integer)

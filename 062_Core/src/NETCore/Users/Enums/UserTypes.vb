@@ -3,6 +3,8 @@ Namespace NETCore.Users.Enums
 ''' Druh osob v seznamu Users.UI.GetList.
 ''' </summary>
 Public Enum UserTypes
+    ''' <summary>Vsichni uzivatele i zamestnanci.</summary>
+    All = 0
     ''' <summary>Zamestnanci (UZIVATELE.Je_Zamestnanec).</summary>
     Employee = 2
 End Enum
