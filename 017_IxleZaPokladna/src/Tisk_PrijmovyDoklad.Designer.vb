@@ -359,7 +359,7 @@ Partial Class Tisk_PrijmovyDoklad
         'Bowa1
         '
         Me.Bowa1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Bowa1.iTypPokladnihoDokladu = Ixleza.FiskalniModul.BOWA.TypPokladnihoDokladu.PokladniDoklad
+        Me.Bowa1.iTypPokladnihoDokladu = Ixleza.FiskalniModul.BOWA.TypPokladnihoDokladu.PrijmovyPokladniDoklad
         Me.Bowa1.Location = New System.Drawing.Point(0, 0)
         Me.Bowa1.MinimumSize = New System.Drawing.Size(377, 215)
         Me.Bowa1.Name = "Bowa1"
@@ -376,7 +376,7 @@ Partial Class Tisk_PrijmovyDoklad
         'PosNetHD1
         '
         Me.PosNetHD1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.PosNetHD1.iTypPokladnihoDokladu = Ixleza.FiskalniModul.PosNetHD.TypPokladnihoDokladu.PokladniDoklad
+        Me.PosNetHD1.iTypPokladnihoDokladu = Ixleza.FiskalniModul.PosNetHD.TypPokladnihoDokladu.PrijmovyPokladniDoklad
         Me.PosNetHD1.Location = New System.Drawing.Point(0, 0)
         Me.PosNetHD1.MinimumSize = New System.Drawing.Size(377, 215)
         Me.PosNetHD1.Name = "PosNetHD1"

@@ -100,7 +100,7 @@ Partial Class Tisk_VydajovyDoklad
         'Bowa1
         '
         Me.Bowa1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Bowa1.iTypPokladnihoDokladu = Ixleza.FiskalniModul.BOWA.TypPokladnihoDokladu.VydajovyDoklad
+        Me.Bowa1.iTypPokladnihoDokladu = Ixleza.FiskalniModul.BOWA.TypPokladnihoDokladu.VydajovyPokladniDoklad
         Me.Bowa1.Location = New System.Drawing.Point(0, 0)
         Me.Bowa1.MinimumSize = New System.Drawing.Size(377, 215)
         Me.Bowa1.Name = "Bowa1"
@@ -117,7 +117,7 @@ Partial Class Tisk_VydajovyDoklad
         'PosNetHD1
         '
         Me.PosNetHD1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.PosNetHD1.iTypPokladnihoDokladu = Ixleza.FiskalniModul.PosNetHD.TypPokladnihoDokladu.VydajovyDoklad
+        Me.PosNetHD1.iTypPokladnihoDokladu = Ixleza.FiskalniModul.PosNetHD.TypPokladnihoDokladu.VydajovyPokladniDoklad
         Me.PosNetHD1.Location = New System.Drawing.Point(0, 0)
         Me.PosNetHD1.MinimumSize = New System.Drawing.Size(377, 215)
         Me.PosNetHD1.Name = "PosNetHD1"

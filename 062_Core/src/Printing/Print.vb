@@ -1,5 +1,6 @@
 Imports Core.Enums
 Imports Core.Printing.Enums
+Imports Core.NETCore.Hardware
 
 Namespace Printing
 ''' <summary>
@@ -26,6 +27,85 @@ Public Module Print
     Public Sub NahledTisk(ByVal DocID As Integer, ByVal Qry As String, Optional ByVal Qry2 As String = "", Optional ByVal Qry3 As String = "", Optional ByVal Qry4 As String = "", Optional ByVal Qry5 As String = "", Optional ByVal Printer As String = "", Optional ByVal Type As QryType = QryType.Report, Optional ByVal DocName As String = "")
         Throw New NotSupportedException("Náhled tiskopisu " & DocID & " (" & DocName & ") ukazuje prohlížeč tiskových sestav, který zde není.")
     End Sub
+
+#Region "Fiskalni pokladna"
+    ' Pokladni doklad IDDoklad jde do fiskalni pokladny tohoto pocitace (FM520_SerialPortSettings):
+    ' prikaz, ID dokladu, ucel a nenulove castky platidel (PLn=castka). Zapsany original se u dokladu
+    ' oznaci (PrintedOnFiskal, FiskalPrintType = druh); kopie jen posle cislo dokladu a druh kopie.
+
+    Private Function CastkaPlatidla(ByVal Platidlo As String, ByVal Castka As Object) As String
+        If Castka Is Nothing OrElse IsDBNull(Castka) OrElse Val(Castka & "") = 0 Then Return Nothing
+        Return Platidlo & "=" & CDbl(Castka).ToString("0.00", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    Private Function TiskniNaFiskal(ByVal IDDoklad As Integer, ByVal Druh As FiscalRegister.TypDatovehoStreamu, ByVal Original As Boolean, ByVal Prikaz As String, ByVal ParamArray Pole() As Object) As Boolean
+        Dim Linka As New FiskalniLinka(FM520_SerialPortSettings.LoadSerPortSettings)
+        Dim Stav As FM520Control.NavratovyStav
+        Try
+            Stav = Linka.Posli(Prikaz, (New Object() {IDDoklad}).Concat(Pole.Where(Function(p) p IsNot Nothing)).ToArray)
+        Finally
+            Linka.Close()
+        End Try
+        If Stav <> FM520Control.NavratovyStav.OK_WithESC Then
+            Ixleza.Controls.UI.MsgboxTranslated("Doklad se do fiskálního modulu nezapsal: " & FM520Control.GetErrorString(Stav) & " " & Linka.PosledniChyba, MsgBoxStyle.Exclamation, Nothing, "")
+            Return False
+        End If
+        If Original Then
+            Using cn = Global.Core.NETCore.Database.Connection
+                Dim cm As New SqlCommand("UPDATE DOKLADY_PrijmoveDoklady SET PrintedOnFiskal=1, FiskalPrintType=@Druh WHERE ID=@ID", cn)
+                cm.Parameters.AddWithValue("@Druh", CInt(Druh))
+                cm.Parameters.AddWithValue("@ID", IDDoklad)
+                cm.ExecuteNonQuery()
+            End Using
+        End If
+        Return True
+    End Function
+
+    Public Function PrintVkladOnFiskal_BOWA(ByVal IDDoklad As Integer, ByVal PL1 As Object, ByVal PL2 As Object, ByVal PL3 As Object, ByVal PL4 As Object, ByVal PL5 As Object, ByVal PL6 As Object, ByVal PL7 As Object, ByVal PL8 As Object, ByVal PL16 As Object, ByVal Ucel As String) As Boolean
+        Return TiskniNaFiskal(IDDoklad, FiscalRegister.TypDatovehoStreamu.VkladDoPokladny, True, "VKLAD", Ucel, CastkaPlatidla("PL1", PL1), CastkaPlatidla("PL2", PL2), CastkaPlatidla("PL3", PL3), CastkaPlatidla("PL4", PL4), CastkaPlatidla("PL5", PL5), CastkaPlatidla("PL6", PL6), CastkaPlatidla("PL7", PL7), CastkaPlatidla("PL8", PL8), CastkaPlatidla("PL16", PL16))
+    End Function
+
+    Public Function PrintVyberOnFiskal_BOWA(ByVal IDDoklad As Integer, ByVal PL1 As Object, ByVal PL2 As Object, ByVal PL3 As Object, ByVal PL4 As Object, ByVal PL5 As Object, ByVal PL6 As Object, ByVal PL7 As Object, ByVal PL8 As Object, ByVal PL16 As Object, ByVal Ucel As String) As Boolean
+        Return TiskniNaFiskal(IDDoklad, FiscalRegister.TypDatovehoStreamu.VyberZPokladny, True, "VYBER", Ucel, CastkaPlatidla("PL1", PL1), CastkaPlatidla("PL2", PL2), CastkaPlatidla("PL3", PL3), CastkaPlatidla("PL4", PL4), CastkaPlatidla("PL5", PL5), CastkaPlatidla("PL6", PL6), CastkaPlatidla("PL7", PL7), CastkaPlatidla("PL8", PL8), CastkaPlatidla("PL16", PL16))
+    End Function
+
+    ''' <summary>Uhrada pohledavky (se zapornou castkou zavazku) se u dokladu oznaci druhem A_TSKopie, jehoz kopii BOWA tiskne.</summary>
+    Public Function PrintUhradaPohledavkyOnFiskal_BOWA(ByVal IDDoklad As Integer, ByVal Castka As Object, ByVal Ucel As String) As Boolean
+        Return TiskniNaFiskal(IDDoklad, FiscalRegister.TypDatovehoStreamu.A_TSKopie, True, "UHRADA", Ucel, CastkaPlatidla("PL16", Castka))
+    End Function
+
+    Public Function PrintKopieOnFiskal_BOWA(ByVal IDDoklad As Integer, ByVal Druh As FiscalRegister.TypDatovehoStreamu) As Boolean
+        Return TiskniNaFiskal(IDDoklad, Druh, False, "KOPIE", Druh.ToString)
+    End Function
+
+    Public Function PrintVkladOnFiskal_FT4000(ByVal IDDoklad As Integer, ByVal Hotovost As Object, ByVal PlatebniKarta As Object, ByVal Stravenky As Object, ByVal Seky As Object, ByVal PL6 As Object, ByVal PL7 As Object, ByVal PL8 As Object, ByVal PL9 As Object, ByVal PL10 As Object, ByVal Ucel As String) As Boolean
+        Return TiskniNaFiskal(IDDoklad, FiscalRegister.TypDatovehoStreamu.VkladDoPokladny, True, "VKLAD", Ucel, CastkaPlatidla("Hotovost", Hotovost), CastkaPlatidla("PlatebniKarta", PlatebniKarta), CastkaPlatidla("Stravenky", Stravenky), CastkaPlatidla("Seky", Seky), CastkaPlatidla("PL6", PL6), CastkaPlatidla("PL7", PL7), CastkaPlatidla("PL8", PL8), CastkaPlatidla("PL9", PL9), CastkaPlatidla("PL10", PL10))
+    End Function
+
+    Public Function PrintVyberOnFiskal_FT4000(ByVal IDDoklad As Integer, ByVal Hotovost As Object, ByVal PlatebniKarta As Object, ByVal Stravenky As Object, ByVal Seky As Object, ByVal PL6 As Object, ByVal PL7 As Object, ByVal PL8 As Object, ByVal PL9 As Object, ByVal PL10 As Object, ByVal Ucel As String) As Boolean
+        Return TiskniNaFiskal(IDDoklad, FiscalRegister.TypDatovehoStreamu.VyberZPokladny, True, "VYBER", Ucel, CastkaPlatidla("Hotovost", Hotovost), CastkaPlatidla("PlatebniKarta", PlatebniKarta), CastkaPlatidla("Stravenky", Stravenky), CastkaPlatidla("Seky", Seky), CastkaPlatidla("PL6", PL6), CastkaPlatidla("PL7", PL7), CastkaPlatidla("PL8", PL8), CastkaPlatidla("PL9", PL9), CastkaPlatidla("PL10", PL10))
+    End Function
+
+    Public Function PrintUhradaOnFiskal_FT4000(ByVal IDDoklad As Integer, ByVal Castka As Object, ByVal Ucel As String) As Boolean
+        Return TiskniNaFiskal(IDDoklad, FiscalRegister.TypDatovehoStreamu.UhradaFaktury, True, "UHRADA", Ucel, CastkaPlatidla("Hotovost", Castka))
+    End Function
+
+    Public Function PrintKopieOnFiskal_FT4000(ByVal IDDoklad As Integer, ByVal Druh As FiscalRegister.TypDatovehoStreamu) As Boolean
+        Return TiskniNaFiskal(IDDoklad, Druh, False, "KOPIE", Druh.ToString)
+    End Function
+
+    Public Function PrintVkladOnFiskal_PosNet(ByVal IDDoklad As Integer, ByVal Castka As Object, ByVal Platidlo As PosNetControl.FiskalPaymentType, ByVal Ucel As String) As Boolean
+        Return TiskniNaFiskal(IDDoklad, FiscalRegister.TypDatovehoStreamu.VkladDoPokladny, True, "VKLAD", Ucel, CastkaPlatidla("PL" & CInt(Platidlo), Castka))
+    End Function
+
+    Public Function PrintVyberOnFiskal_PosNet(ByVal IDDoklad As Integer, ByVal Castka As Object, ByVal Platidlo As PosNetControl.FiskalPaymentType, ByVal Ucel As String) As Boolean
+        Return TiskniNaFiskal(IDDoklad, FiscalRegister.TypDatovehoStreamu.VyberZPokladny, True, "VYBER", Ucel, CastkaPlatidla("PL" & CInt(Platidlo), Castka))
+    End Function
+
+    Public Function PrintKopieOnFiskal_PosNet(ByVal IDDoklad As Integer, ByVal Druh As FiscalRegister.TypDatovehoStreamu) As Boolean
+        Return TiskniNaFiskal(IDDoklad, Druh, False, "KOPIE", Druh.ToString)
+    End Function
+#End Region
 
 End Module
 End Namespace
