@@ -82,7 +82,8 @@ Public Class FiscalRegister
     ''' <summary>Naplni pole struktury T hodnotami nastaveni Prefix + nazev pole; chybejici zustanou prazdne.</summary>
     Friend Shared Function NactiNastaveni(Of T As Structure)(ByVal Prefix As String) As T
         Dim Hodnoty = NactiHodnoty(Prefix)
-        Dim Vysledek As Object = New T
+        ' Jako ValueType: promenna typu Object by se pri kazdem SetValue predala jako kopie.
+        Dim Vysledek As ValueType = New T
         For Each f In GetType(T).GetFields
             Dim h As String = Nothing
             If Not Hodnoty.TryGetValue(f.Name, h) Then Continue For
