@@ -43,8 +43,11 @@ Public Class FM520Control
         Linka.Close()
     End Sub
 
+    ''' <summary>Zda pokladna odpovida; port, ktery nebyl otevren, zase zavre.</summary>
     Public Function TestKomunikace() As NavratovyStav
-        Return Linka.Posli("TEST")
+        Dim Otevren As Boolean = IsOpen
+        TestKomunikace = Linka.Posli("TEST")
+        If Not Otevren Then Linka.Close()
     End Function
 
     Public Function Init() As NavratovyStav
