@@ -1,5 +1,5 @@
-' Stand-in for the HTML editor control (Ixleza.HTML.Editor.HTMLEditor) that 031, 022 and 024 place on
-' their forms. It edits the HTML source in a plain text box: DocumentHTML is the whole document,
+' The HTML editor control (Ixleza.HTML.Editor.HTMLEditor) that 031, 022, 024 and Core place on
+' their forms. It edits the HTML source in a text box: DocumentHTML is the whole document,
 ' DocumentBody the part inside <body>, GetImageSrcs the src of each <img>. The toolbar buttons
 ' the designers switch on and off are kept as settings only.
 Imports System.Text.RegularExpressions
