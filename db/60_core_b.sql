@@ -70,3 +70,21 @@ GO
 -- 777, 778, 779) are longer than a setting value was.
 ALTER TABLE Z_SYSTEM_GLOBAL_SETTING ALTER COLUMN SET_VALUE nvarchar(max) NULL
 GO
+
+-- Attendance print rows, one per day of the printed month, tagged with the print's Guid
+-- (NETCore.Dochazka.Print.GenerujDenniDataproTisk; 060 AX_DochazkaDetail deletes them after).
+CREATE TABLE PERSONALISTIKA_VykazPrace_Detaily_Print (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Guid nvarchar(50) NULL,
+    ID_Uzivatel int NULL,
+    Datum datetime NULL,
+    TypDne nvarchar(100) NULL,
+    Prichod datetime NULL,
+    Odchod datetime NULL,
+    Odpracovano decimal(9, 2) NULL
+)
+GO
+
+-- The staff tree of the attendance overview by employee (060 FrmDochazkaPrehledDleZamestnance).
+ALTER TABLE UZIVATELE ADD ID_Stredisko int NULL, ID_Parent int NULL, Expanded int NULL, ID_Level int NULL
+GO

@@ -14,6 +14,8 @@ Public Class CoreScreensTests
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        ' The ADODB connection that 060's staff tree reads through, opened after login as the start does.
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
     End Sub
 
 #Region "Helpers"
@@ -377,6 +379,46 @@ Public Class CoreScreensTests
                 Assert.Equal("08:00:00", R.Cells("DobaTrvaniAkce").Value)
             End Using
         Finally
+            Value("DELETE PERSONALISTIKA_VykazPrace_Detaily WHERE ID=@ID", ID)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DOCHAZKA_PREHLED_ShowsTheEmployeesMonthAndPrintsIt()
+        Dim Datum = New Date(Now.Year, Now.Month, 3, 6, 30, 0)
+        Dim ID = CInt(Value("INSERT INTO PERSONALISTIKA_VykazPrace_Detaily (ID_Uzivatel, Datum, ID_Akce, DatumProtiAkce, ID_ProtiAkce) VALUES (1, '" & Format(Datum, "yyyy-MM-ddTHH:mm:ss") & "', 1, '" & Format(Datum.AddHours(7.5), "yyyy-MM-ddTHH:mm:ss") & "', 2); SELECT SCOPE_IDENTITY()"))
+        Dim IDReport = CInt(Value("INSERT INTO PRINT_Report (ID_Skupina, Nazev) VALUES (@ID, N'Docházka měsíc'); SELECT SCOPE_IDENTITY()", Ixleza.Dochazka.Tisk_Dochazka.PrintGroup))
+        Try
+            Using F = Open(New Ixleza.Dochazka.FrmDochazkaPrehledDleZamestnance)
+                ' The staff tree starts at the logged-in user, whose month the detail shows.
+                Dim Strom = F.Controls.Find("Grd", True).OfType(Of UltraGrid).Single(Function(g) g.DisplayLayout.Bands.Count > 0 AndAlso g.DisplayLayout.Bands(0).Columns.Exists("Jmeno"))
+                Assert.Equal(1, CInt(Strom.Rows(0).Cells("ID").Value))
+                Dim Detail = Find(Of Ixleza.Dochazka.AX_DochazkaDetail)(F, "AX_DochazkaDetail1")
+                Dim R = Find(Of UltraGrid)(Detail, "grd").Rows.Cast(Of UltraGridRow).Single(Function(x) CInt(x.Cells("ID").Value) = ID)
+                Assert.Equal("06:30", R.Cells("Hodiny").Value)
+
+                ' Print: one row a day; the day's hours; the job goes to the print server's queue.
+                Dim Dni As Integer = -1, Hodiny As Decimal = -1
+                Using Tick As New Timer With {.Interval = 100}
+                    AddHandler Tick.Tick, Sub()
+                                              Dim T = Application.OpenForms.OfType(Of Ixleza.Dochazka.Tisk_Dochazka).FirstOrDefault()
+                                              If T Is Nothing OrElse Not T.Visible OrElse Dni >= 0 Then Return
+                                              Dim G = Find(Of UltraGrid)(T, "Grd")
+                                              Dni = G.Rows.Count
+                                              Hodiny = CDec(G.Rows(2).Cells("Odpracovano").Value)
+                                              Find(Of Button)(T, "BtnTisk").PerformClick()
+                                          End Sub
+                    Tick.Start()
+                    GetType(Ixleza.Dochazka.AX_DochazkaDetail).GetMethod("Print", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Detail, Nothing)
+                    Tick.Stop()
+                End Using
+                Assert.Equal(Date.DaysInMonth(Now.Year, Now.Month), Dni)
+                Assert.Equal(7.5D, Hodiny)
+                Assert.Contains("{PERSONALISTIKA_VykazPrace_Detaily_Print.Guid}", CStr(Value("SELECT ReportQry FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID", IDReport)))
+                Assert.Equal(0, CInt(Value("SELECT count(*) FROM PERSONALISTIKA_VykazPrace_Detaily_Print")))
+            End Using
+        Finally
+            Value("DELETE OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE PRINT_Report WHERE ID=@ID", IDReport)
             Value("DELETE PERSONALISTIKA_VykazPrace_Detaily WHERE ID=@ID", ID)
         End Try
     End Sub

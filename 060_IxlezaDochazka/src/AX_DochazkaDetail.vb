@@ -135,8 +135,8 @@ Public Class AX_DochazkaDetail
         ' A NULL counter-event concatenated with an empty string gives length 0, so such rows keep
         ' an empty duration.
         If CStr(e.Row.Cells("DatumProtiAkce").Value & String.Empty).Length > 0 Then
-            Dim d1 As DateTime = CDate(e.Row.Cells("DatumProtiAkce").Value)
-            Dim d2 As DateTime = CDate(e.Row.Cells("Datum").Value)
+            Dim d1 As Date = CDate(e.Row.Cells("DatumProtiAkce").Value)
+            Dim d2 As Date = CDate(e.Row.Cells("Datum").Value)
             ' Duration is counter-event minus event. For 08:30 to 16:45 it shows "08:15:00"; past
             ' a day it shows "1.02:00:00", and an earlier counter-event gives a negative value.
             Dim ts As TimeSpan = New TimeSpan(d1.Ticks - d2.Ticks)
@@ -183,20 +183,20 @@ Public Class AX_DochazkaDetail
 
     Private Sub Print()
         Dim sqlC As System.Data.SqlClient.SqlCommand
-        Dim DenniData As DateTime
+        Dim DenniData As Date
         Dim GUID As String
 
         Dim i As Integer = 1
         ' The GUID tags the print rows of this run only, so the report reads them and the final
         ' DELETE removes just these.
         GUID = System.Guid.NewGuid.ToString
-        Dim DenVMesici As Integer = DateTime.DaysInMonth(AxFindBar1.UCTRok, AxFindBar1.UCTMesic)
+        Dim DenVMesici As Integer = Date.DaysInMonth(AxFindBar1.UCTRok, AxFindBar1.UCTMesic)
 
         ' One generation call per calendar day, for example 30 calls for April and 29 for February
         ' 2012.
         For i = 1 To DenVMesici
             NETCore.UserInterface.MainForm.GetNew.RaiseProgress(DenVMesici, i, "Generuji přehled docházky")
-            DenniData = New DateTime(AxFindBar1.UCTRok, AxFindBar1.UCTMesic, i)
+            DenniData = New Date(AxFindBar1.UCTRok, AxFindBar1.UCTMesic, i)
             NETCore.Dochazka.Print.GenerujDenniDataproTisk(iIDUZivatel, DenniData, GUID)
         Next
         NETCore.UserInterface.MainForm.GetNew.RaiseProgress()

@@ -28,6 +28,7 @@ Public Class FrmPeriodLocking
             f.Kontrola = Function(d)
                              Dim Mesic As Integer = CInt(d.Hodnota("Mesic"))
                              If Mesic < 1 OrElse Mesic > 12 Then Return "Měsíc je 1 až 12."
+                             If CInt(d.Hodnota("Rok")) < 1900 OrElse CInt(d.Hodnota("Rok")) > 9999 Then Return "Zadejte rok."
                              If Periody.Overovani.Uzamceno(New Date(CInt(d.Hodnota("Rok")), Mesic, 1)) Then Return "Měsíc už je uzamčen."
                              Return ""
                          End Function
