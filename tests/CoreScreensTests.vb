@@ -59,6 +59,26 @@ Public Class CoreScreensTests
         Return Seen
     End Function
 
+    ''' <summary>Runs Action, which asks whether to delete, and answers Yes.</summary>
+    Private Shared Sub Confirm(Action As Action)
+        Dim Answered As Boolean = False
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Answered Then Return
+                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible Then Continue For
+                                          Dim Yes = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse {"Yes", "Ano"}.Contains(b.Text.Replace("&", "")))
+                                          If Yes IsNot Nothing Then Answered = True : Yes.PerformClick()
+                                      Next
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+        Assert.True(Answered)
+        Application.DoEvents()
+    End Sub
+
     Private Shared Sub Ok(d As Form)
         Find(Of Button)(d, "BtnOK").PerformClick()
     End Sub
@@ -116,7 +136,7 @@ Public Class CoreScreensTests
 
             Search(F, "9999")
             SelectRow(F, ID)
-            Click(F, "BtnSmazat")
+            Confirm(Sub() Click(F, "BtnSmazat"))
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM UCTO_Predkontace WHERE ID=@ID", ID)))
             Assert.Null(Row(F, ID))
         End Using
@@ -175,7 +195,7 @@ Public Class CoreScreensTests
                 Assert.Equal(1000D, CDec(Value("SELECT Castka FROM DOKLADY_Uhrady WHERE ID=@ID", ID)))
 
                 SelectRow(F, ID)
-                Click(F, "BtnSmazat")
+                Confirm(Sub() Click(F, "BtnSmazat"))
                 Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Uhrady WHERE ID=@ID", ID)))
             End Using
         Finally
@@ -211,7 +231,7 @@ Public Class CoreScreensTests
                 Assert.Equal("Destičky názvosloví", Row(F, ID).Cells("Nazev").Value)
 
                 SelectRow(F, ID)
-                Click(F, "BtnSmazat")
+                Confirm(Sub() Click(F, "BtnSmazat"))
                 Assert.Null(Row(F, ID))
 
                 ' A product has this name: it is not deleted, and the user is told why.
@@ -252,7 +272,7 @@ Public Class CoreScreensTests
                 Assert.Equal("Podvozek SSK", Row(F, ID).Cells("Skupina").Value)
 
                 SelectRow(F, ID)
-                Click(F, "BtnSmazat")
+                Confirm(Sub() Click(F, "BtnSmazat"))
                 Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_CIS_Sortimenty WHERE ID=@ID", ID)))
             End Using
         Finally
@@ -328,7 +348,7 @@ Public Class CoreScreensTests
                 Assert.Equal("Měsíc už je uzamčen.", Chyba)
 
                 SelectRow(F, ID)
-                Click(F, "BtnSmazat")
+                Confirm(Sub() Click(F, "BtnSmazat"))
                 Assert.False(Core.Periody.Overovani.Uzamceno(IDDoklad))
             End Using
         Finally

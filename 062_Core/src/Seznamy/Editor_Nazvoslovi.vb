@@ -48,7 +48,7 @@ Public Class Editor_Nazvoslovi
             Ixleza.Controls.UI.MsgboxTranslated("Název používají produkty, nelze jej smazat.", MsgBoxStyle.Exclamation, Nothing, "")
             Return False
         End If
-        Return Core.NETCore.Database.DeleteRecord("SKLAD_CIS_Nazvy", ID)
+        Return Core.NETCore.Database.DeleteRecord("SKLAD_CIS_Nazvy", ID, True)
     End Function
 
 End Class

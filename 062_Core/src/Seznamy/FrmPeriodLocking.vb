@@ -40,7 +40,7 @@ Public Class FrmPeriodLocking
     End Function
 
     Protected Overrides Function Smazat(ByVal ID As Integer) As Boolean
-        Return Core.NETCore.Database.DeleteRecord("PERIODY_Uzamceni", ID)
+        Return Core.NETCore.Database.DeleteRecord("PERIODY_Uzamceni", ID, True)
     End Function
 
 End Class

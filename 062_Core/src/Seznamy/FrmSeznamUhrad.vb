@@ -51,7 +51,7 @@ Public Class FrmSeznamUhrad
     End Function
 
     Protected Overrides Function Smazat(ByVal ID As Integer) As Boolean
-        Return Core.NETCore.Database.DeleteRecord("DOKLADY_Uhrady", ID)
+        Return Core.NETCore.Database.DeleteRecord("DOKLADY_Uhrady", ID, True)
     End Function
 
 End Class

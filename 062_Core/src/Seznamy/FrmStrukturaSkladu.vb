@@ -63,7 +63,7 @@ Public Class FrmStrukturaSkladu
             Ixleza.Controls.UI.MsgboxTranslated("Sortiment obsahuje názvy produktů, nelze jej smazat.", MsgBoxStyle.Exclamation, Nothing, "")
             Return False
         End If
-        Return Core.NETCore.Database.DeleteRecord("SKLAD_CIS_Sortimenty", ID)
+        Return Core.NETCore.Database.DeleteRecord("SKLAD_CIS_Sortimenty", ID, True)
     End Function
 
 End Class

@@ -14,6 +14,7 @@ Public MustInherit Class SeznamTabulky
     Protected WithEvents BtnNovy As New IStandardButton
     Protected WithEvents BtnUpravit As New IStandardButton
     Protected WithEvents BtnSmazat As New IStandardButton
+    Private iJenProCteni As Boolean = False
 
     Protected Sub New(ByVal Nadpis As String, ByVal Popis As String)
         MyBase.New()
@@ -58,6 +59,7 @@ Public MustInherit Class SeznamTabulky
 
     ''' <summary>Seznam jen ke čtení: bez tlačítek Nový, Upravit a Smazat.</summary>
     Protected Sub JenProCteni()
+        iJenProCteni = True
         Tlacitka.Visible = False
     End Sub
 
@@ -88,7 +90,7 @@ Public MustInherit Class SeznamTabulky
     End Sub
 
     Private Sub Grid_OnEdit() Handles Grid.OnEdit
-        If Not Tlacitka.Visible OrElse Grid.SelectedID <= 0 Then Exit Sub
+        If iJenProCteni OrElse Not BtnUpravit.Enabled OrElse Grid.SelectedID <= 0 Then Exit Sub
         If Upravit(Grid.SelectedID) Then Nacist()
     End Sub
 
@@ -97,7 +99,7 @@ Public MustInherit Class SeznamTabulky
     End Sub
 
     Private Sub Grid_OnDelete() Handles Grid.OnDelete
-        If Not Tlacitka.Visible OrElse Grid.SelectedID <= 0 Then Exit Sub
+        If iJenProCteni OrElse Not BtnSmazat.Enabled OrElse Grid.SelectedID <= 0 Then Exit Sub
         If Smazat(Grid.SelectedID) Then Nacist()
     End Sub
 

@@ -64,7 +64,7 @@ Public Class FrmUctoPredkontaceEditor
     End Function
 
     Protected Overrides Function Smazat(ByVal ID As Integer) As Boolean
-        Return Core.NETCore.Database.DeleteRecord("UCTO_Predkontace", ID)
+        Return Core.NETCore.Database.DeleteRecord("UCTO_Predkontace", ID, True)
     End Function
 
 End Class
