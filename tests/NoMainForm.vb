@@ -14,4 +14,7 @@ Public Class NoMainForm
     End Sub
     Public Sub SetCursor(c As Cursor) Implements Core.NETCore.UserInterface.IMainForm.SetCursor
     End Sub
+    Public Sub AddForm(f As Ixleza.Controls.IForm) Implements Core.NETCore.UserInterface.IMainForm.AddForm
+        f.Show()
+    End Sub
 End Class

@@ -27,7 +27,7 @@ Public Class Add_Vlastnost
         iIDSkupina = IDSkupina
         iIDTyp = IDTyp
 
-        Me.OpenMode = IIf(NewMode, Enums.OpenModeList.omNEW, Enums.OpenModeList.omEDIT)
+        Me.OpenMode = IIf(NewMode, Ixleza.Controls.Enums.OpenModeList._New, Ixleza.Controls.Enums.OpenModeList._Edit)
 
         Call Nacist()
 

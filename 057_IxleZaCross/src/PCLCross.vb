@@ -20,7 +20,7 @@ Public Class PCLCross
             Return New PCLCross()
         End Get
     End Property
-    Public Function Add() As Integer
+    Public Overrides Function Add() As Integer
 
         ' The right is checked before an ID is reserved, so a denied user reserves none. Return
         ' Nothing in an Integer function yields 0.
@@ -65,7 +65,7 @@ Public Class PCLCross
     ''' <summary>
     ''' Same flow as Add(), with NewOE passed to the card.
     ''' </summary>
-    Public Function Add(NewOE As String) As Integer
+    Public Overrides Function Add(NewOE As String) As Integer
 
         If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(220) Then ' Opravnìní vytvoøení nového kódu zboží
             Return Nothing
@@ -98,7 +98,7 @@ Public Class PCLCross
 
     End Function
 
-    Public Sub Open(ID As Integer)
+    Public Overrides Sub Open(ID As Integer)
 
 
         If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(221) Then ' Opravnìní editace kódu zboží

@@ -88,7 +88,7 @@ Partial Public Class ctlCross
         Catch ex As Exception
             ' Errors are reported here and not rethrown, so labels set before the failure keep
             ' their new text.
-            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 

@@ -395,6 +395,11 @@ Namespace Infragistics.Win.UltraWinEditors
             End Set
         End Property
         Public Shadows ReadOnly Property Items As New ValueListItemsCollection
+        ''' <summary>Empties the editor: its items and its text.</summary>
+        Public Sub Clear()
+            Items.Clear()
+            Text = ""
+        End Sub
         Private _valueList As ValueList
         Public Property ValueList As ValueList
             Get

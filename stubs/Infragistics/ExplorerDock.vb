@@ -60,7 +60,12 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Public Property EditAppearance As New Appearance
         Public Property CheckedAppearance As New Appearance
     End Class
+    Public Enum ItemDragStyle
+        [Default] = 0 : None : WithinGroup : WithinAndAcrossGroups
+    End Enum
     Public Class GroupSettings
+        Public Property HeaderVisible As DefaultableBoolean
+        Public Property NavigationAllowHide As DefaultableBoolean
         Public Property AllowDrag As DefaultableBoolean
         Public Property AllowEdit As DefaultableBoolean
         Public Property AllowItemDrop As DefaultableBoolean
@@ -78,6 +83,10 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Public ReadOnly Property AppearancesLarge As New AppearancesSet
     End Class
     Public Class ItemSettings
+        Public Property AllowDragCopy As ItemDragStyle
+        Public Property AllowDragMove As ItemDragStyle
+        Public Property HotTracking As DefaultableBoolean
+        Public Property Indent As Integer
         Public Property Style As ItemStyle
         Public Property HotTrackBorderStyle As UIElementBorderStyle
         Public Property HotTrackStyle As ItemHotTrackStyle
@@ -495,9 +504,15 @@ Namespace Infragistics.Win.UltraWinDock
     End Class
 
     Public Class DockableControlPane
+        Inherits DockablePaneBase
         Public Sub New(key As String, text As String, control As Control)
             Me.Key = key : Me.Text = text : Me.Control = control
         End Sub
+        ''' <summary>The designer's form: the pane's id, its parent's and the float and dock positions.</summary>
+        Public Sub New(id As Guid, floatingParentId As Guid, floatingIndex As Integer, dockedParentId As Guid, dockedIndex As Integer)
+            Me.Key = id.ToString
+        End Sub
+        Public Property OriginalControlBounds As Rectangle
         Public Property Key As String
         Public Property Text As String
         Public Property TextTab As String
@@ -602,6 +617,7 @@ Namespace Infragistics.Win.UltraWinDock
         Public Property ShowMenuButton As DefaultableBoolean
         Public Property LayoutStyle As DockAreaLayoutStyle
         Public Property Enabled As Boolean = True
+        Public ReadOnly Property DockAreas As New DockAreasCollection(Me)
         Public Function DockControls(controls As Control(), location As DockedLocation) As DockableControlPane
             Dim pane As DockableControlPane = Nothing
             For Each c In controls

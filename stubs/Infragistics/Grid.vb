@@ -403,8 +403,13 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property Key As String
         Public Property Index As Integer
         Public ReadOnly Property ParentIndex As Integer
-        Friend Layout As UltraGridLayout
+        Public Layout As UltraGridLayout
         Friend Bound As Boolean
+        Public ReadOnly Property Groups As New GroupsCollection
+        ''' <summary>Fits the shown columns to their content.</summary>
+        Public Sub PerformAutoResizeColumns(sizeHiddenColumns As Boolean, type As PerformAutoSizeType)
+            If Layout IsNot Nothing AndAlso Index = 0 Then Layout.Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
+        End Sub
         Public ReadOnly Property Columns As ColumnsCollection
         Public ReadOnly Property Override As New UltraGridOverride
         Public Property UseRowLayout As Boolean
@@ -476,6 +481,12 @@ Namespace Infragistics.Win.UltraWinGrid
         Protected Overrides Sub OnRemoved(item As UltraGridColumn)
             If item.Shown IsNot Nothing AndAlso item.Shown.DataGridView IsNot Nothing AndAlso item.Shown.DataPropertyName = "" Then item.Shown.DataGridView.Columns.Remove(item.Shown)
         End Sub
+        ''' <summary>Removes the unbound columns.</summary>
+        Public Sub ClearUnbound()
+            For Each c In List.Where(Function(x) x.Unbound).ToList()
+                Remove(c)
+            Next
+        End Sub
         ''' <summary>Adds an unbound column.</summary>
         Public Overloads Function Add(key As String) As UltraGridColumn
             Return Add(key, key)
@@ -489,6 +500,7 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class ColumnHeader
+        Public Property Tag As Object
         Friend Column_ As UltraGridColumn
         Private _caption As String
         Public Property Caption As String
@@ -567,6 +579,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property DisplayFormat As String = "{0}"
     End Class
     Public Class UltraGridColumn
+        Public Property Group As UltraGridGroup
         Public Property AllowRowSummaries As AllowRowSummaries
         Public Property AutoCompleteMode As AutoCompleteMode
         Public Property AutoSizeEdit As DefaultableBoolean
@@ -895,6 +908,11 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Shown.IsNewRow
             End Get
         End Property
+        Public ReadOnly Property IsFilteredOut As Boolean
+            Get
+                Return Not Shown.Visible
+            End Get
+        End Property
         Public ReadOnly Property IsActiveRow As Boolean
             Get
                 Return Grid.ActiveRow Is Me
@@ -1018,6 +1036,17 @@ Namespace Infragistics.Win.UltraWinGrid
         Private ReadOnly _grid As UltraGrid
         Friend Sub New(grid As UltraGrid)
             _grid = grid
+        End Sub
+        ''' <summary>Moves the row to the index: its data row is put back into the bound table there.</summary>
+        Public Sub Move(row As UltraGridRow, index As Integer)
+            Dim drv = TryCast(row.Shown.DataBoundItem, DataRowView)
+            If drv Is Nothing Then Return
+            Dim t = drv.Row.Table
+            Dim copy = t.NewRow()
+            copy.ItemArray = drv.Row.ItemArray
+            t.Rows.Remove(drv.Row)
+            t.Rows.InsertAt(copy, Math.Min(index, t.Rows.Count))
+            copy.AcceptChanges()
         End Sub
         Private Function DataRows() As IEnumerable(Of UltraGridRow)
             Return _grid.BaseRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) _grid.RowOf(r))
@@ -1170,8 +1199,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
 #Region "UI elements"
     Public Class UltraGridUIElement
-        Inherits UIElement
-        Public Property LastElementEntered As UIElement
+        Inherits ControlUIElementBase
         ''' <summary>The header or row element under the point of the grid.</summary>
         Public Overrides Function ElementFromPoint(p As Point) As UIElement
             Dim g = TryCast(Control, UltraGrid)
@@ -1276,6 +1304,18 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Public ReadOnly Property Type As Type
     End Class
+    Public Class BeforeSelectChangeEventArgs : Inherits CancelEventArgs
+        Public Sub New(type As Type)
+            Me.Type = type
+        End Sub
+        Public ReadOnly Property Type As Type
+    End Class
+    Public Class RowScrollRegionEventArgs : Inherits EventArgs
+        Public Sub New(region As RowScrollRegion)
+            Me.RowScrollRegion = region
+        End Sub
+        Public ReadOnly Property RowScrollRegion As RowScrollRegion
+    End Class
 #End Region
 
     ''' <summary>
@@ -1307,6 +1347,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event AfterSelectChange As EventHandler(Of AfterSelectChangeEventArgs)
         Public Event AfterSortChange As EventHandler
         Public Event PropertyChanged As PropertyChangedEventHandler
+        Public Event BeforeCellActivate As EventHandler(Of CancelableCellEventArgs)
+        Public Event BeforeSelectChange As EventHandler(Of BeforeSelectChangeEventArgs)
+        Public Event AfterRowRegionScroll As EventHandler(Of RowScrollRegionEventArgs)
+        Public Event MouseEnterElement As EventHandler(Of UIElementEventArgs)
 
         Private ReadOnly _rowMap As New Dictionary(Of DataGridViewRow, UltraGridRow)
         Private _binding As Boolean
@@ -1342,6 +1386,17 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property TextRenderingMode As TextRenderingMode
         Public Property StyleSetName As String = ""
         Public Property StyleLibraryName As String = ""
+        Private _scrollRegion As RowScrollRegion
+        Public ReadOnly Property ActiveRowScrollRegion As RowScrollRegion
+            Get
+                If _scrollRegion Is Nothing Then _scrollRegion = New RowScrollRegion(Me)
+                Return _scrollRegion
+            End Get
+        End Property
+        Protected Overrides Sub OnScroll(e As ScrollEventArgs)
+            MyBase.OnScroll(e)
+            If e.ScrollOrientation = ScrollOrientation.VerticalScroll Then RaiseEvent AfterRowRegionScroll(Me, New RowScrollRegionEventArgs(ActiveRowScrollRegion))
+        End Sub
 
         Friend Function RowOf(r As DataGridViewRow) As UltraGridRow
             Dim u As UltraGridRow = Nothing

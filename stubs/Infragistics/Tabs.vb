@@ -4,6 +4,9 @@
 Imports System.ComponentModel
 
 Namespace Infragistics.Win.UltraWinTabs
+    Public Enum TabOrientation
+        [Default] = 0 : TopLeft : TopRight : BottomLeft : BottomRight : LeftTop : LeftBottom : RightTop : RightBottom
+    End Enum
     Public Enum TabStyle
         [Default] = 0 : Flat : PropertyPage : Office2003 : Office2007Ribbon : Office2010Ribbon : VisualStudio2005 : VisualStudio2008 : Excel
         VisualStudio
@@ -86,9 +89,6 @@ Namespace Infragistics.Win.UltraWinTabControl
         WindowsXPCommand
         WindowsXPCommandArea
         WorksheetFillEditors
-    End Enum
-    Public Enum TabOrientation
-        [Default] = 0 : TopLeft : TopRight : BottomLeft : BottomRight : LeftTop : LeftBottom : RightTop : RightBottom
     End Enum
 
     ''' <summary>The page of one tab: a TabPage.</summary>
@@ -323,7 +323,7 @@ Namespace Infragistics.Win.UltraWinTabControl
         Public Property SpaceBeforeTabs As DefaultableInteger
         Public Property SpaceAfterTabs As DefaultableInteger
         Public Property TabLayoutStyle As UltraWinTabs.TabLayoutStyle
-        Public Property TabOrientation As TabOrientation
+        Public Property TabOrientation As UltraWinTabs.TabOrientation
         Public Property TabCloseButtonVisibility As UltraWinTabs.TabCloseButtonVisibility
         Public Property CloseButtonLocation As UltraWinTabs.TabCloseButtonLocation
         Public Property ShowTabListButton As DefaultableBoolean

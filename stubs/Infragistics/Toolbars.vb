@@ -246,6 +246,19 @@ Namespace Infragistics.Win.UltraWinToolbars
         End Sub
     End Class
 
+    Public Enum DropDownArrowStyle
+        [Default] = 0 : Standard : Segmented : None
+    End Enum
+    ''' <summary>A tool that drops down a control of the form (ControlName).</summary>
+    Public Class PopupControlContainerTool
+        Inherits ToolBase
+        Public Sub New(key As String)
+            MyBase.New(key)
+        End Sub
+        Public Property ControlName As String
+        Public Property DropDownArrowStyle As DropDownArrowStyle
+    End Class
+
     Public Class LabelTool
         Inherits ToolBase
         Public Sub New(key As String)
@@ -348,6 +361,8 @@ Namespace Infragistics.Win.UltraWinToolbars
         End Function
     End Class
     Public Class PopupMenuSettings
+        Public Property IsSideStripVisible As DefaultableBoolean
+        Public Property SideStripWidth As Integer
         Public Property Appearance As New Appearance
         Public Property ToolAppearance As New Appearance
         Public Property SideStripAppearance As New Appearance
@@ -649,11 +664,11 @@ Namespace Infragistics.Win.UltraWinToolbars
 #End Region
 
 #Region "Event args"
-    Public Class ToolClickEventArgs : Inherits EventArgs
+    Public Class ToolClickEventArgs : Inherits ToolEventArgs
         Public Sub New(tool As ToolBase, listToolItem As Object)
-            Me.Tool = tool : Me.ListToolItem = listToolItem
+            MyBase.New(tool)
+            Me.ListToolItem = listToolItem
         End Sub
-        Public ReadOnly Property Tool As ToolBase
         Public ReadOnly Property ListToolItem As Object
     End Class
     Public Class ToolEventArgs : Inherits EventArgs
@@ -713,6 +728,9 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Event AfterToolCloseup As EventHandler(Of ToolDropdownEventArgs)
         Public Event ToolbarModified As EventHandler(Of ToolbarModifiedEventArgs)
         Public Event PropertyChanged As PropertyChangedEventHandler
+        Public Event ToolKeyPress As EventHandler(Of ToolKeyPressEventArgs)
+        Public Event MouseEnterElement As EventHandler(Of UIElementEventArgs)
+        Public Event MouseLeaveElement As EventHandler(Of UIElementEventArgs)
 
         Friend ReadOnly DockAreas As New List(Of UltraToolbarsDockArea)
         Private _suspended As Boolean

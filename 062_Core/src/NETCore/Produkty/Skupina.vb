@@ -4,5 +4,82 @@ Namespace NETCore.Produkty
 ''' </summary>
 Public Class Skupina
     Inherits Core.[Shared].NETCore.Produkty.Skupina
+    Private Shared iInterface As IxlezaInterface_Skupina = Nothing
+
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Skupina)
+        iInterface = Value
+    End Sub
+
+    Public Shared ReadOnly Property GetNew As IxlezaInterface_Skupina
+        Get
+            Return iInterface
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Nazev skupiny (SKLAD_Produkty.ID_Nazev).
+    ''' </summary>
+    Public Shared Property IDNazev(ByVal IDSkupina As Integer) As Integer
+        Get
+            Dim cm As New SqlCommand("SELECT isnull(ID_Nazev,-1) FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", IDSkupina)
+                Dim o As Object = cm.ExecuteScalar
+                Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+        Set(ByVal value As Integer)
+            Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET ID_Nazev=@Nazev WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Nazev", value)
+                cm.Parameters.AddWithValue("@ID", IDSkupina)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Zmena nazvu skupiny (bez prepoctu cen): uzivatel vybere nazev ze seznamu nazvoslovi.
+    ''' Vraci ID noveho nazvu, nebo -1, kdyz volbu zrusi.
+    ''' </summary>
+    Public Shared Function ZmenitNazevBezCen(ByVal IDSkupina As Integer) As Integer
+        Dim IDNovy As Integer = Global.Core.NETCore.Produkty.Nazev.GetList("")
+        If IDNovy > 0 Then IDNazev(IDSkupina) = IDNovy
+        Return IDNovy
+    End Function
+
+    ''' <summary>
+    ''' Smaze skupinu (SKLAD_Produkty) a jeji spojeni s OE cisly; s Ask se nejdriv zepta.
+    ''' </summary>
+    Public Shared Sub Delete(ByVal IDSkupina As Integer, ByVal Ask As Boolean)
+        If Not Database.DeleteRecord("SKLAD_Produkty", IDSkupina, Ask) Then Exit Sub
+        Dim cm As New SqlCommand("DELETE FROM CROSS_Connection WHERE ID_Produkt=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDSkupina)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' ID skupiny podle kodu zbozi a znacky (TecDoc_BrandName), nebo -1.
+    ''' </summary>
+    Public Shared Function GetID(ByVal KodSkupiny As String, ByVal Znacka As String) As Integer
+        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod AND isnull(TecDoc_BrandName,'')=@Znacka ORDER BY ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Kod", Trim(KodSkupiny & ""))
+            cm.Parameters.AddWithValue("@Znacka", Trim(Znacka & ""))
+            Dim o As Object = cm.ExecuteScalar
+            If o Is Nothing OrElse IsDBNull(o) Then Return -1
+            Return CInt(o)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

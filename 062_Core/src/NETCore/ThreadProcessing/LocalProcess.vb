@@ -28,6 +28,8 @@ Public Class LocalProcess
     Public Event JustDoWorkCompleted(ByVal Result As Object, ByVal Canceled As Boolean)
     Public Event AsyncOperationBegin()
     Public Event AsyncOperationEnd()
+    ''' <summary>Vysledek prikazu (Command) typu DataSet nebo Recordset.</summary>
+    Public Event DataSetLoaded(ByVal ds As DataSet)
 
     Private WithEvents bw As New BackgroundWorker With {.WorkerReportsProgress = True, .WorkerSupportsCancellation = True}
 
@@ -71,11 +73,26 @@ Public Class LocalProcess
         If AllowCancel AndAlso bw.IsBusy Then bw.CancelAsync()
     End Sub
 
+    Public Sub Dispose()
+        bw.Dispose()
+    End Sub
+
     Public Sub DoWorkReportProgress(ByVal Percent As Integer, Optional ByVal UserState As Object = Nothing)
         bw.ReportProgress(Percent, UserState)
     End Sub
 
     Private Sub bw_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles bw.DoWork
+        If Trim(Command & "").Length > 0 AndAlso (ResultType And (ResultTypes.DataSet Or ResultTypes.Recordset)) <> 0 Then
+            ' Prikaz bezi na vlastnim spojeni; prubeh 0 a 100 ohranicuje cekani na server.
+            bw.ReportProgress(0)
+            Dim ds As New DataSet
+            Using cn As SqlConnection = Database.Connection, da As New SqlDataAdapter(Command, cn)
+                da.SelectCommand.CommandTimeout = Timeout \ 1000
+                da.Fill(ds)
+            End Using
+            bw.ReportProgress(100)
+            e.Result = ds
+        End If
         RaiseEvent DoWork(Me, e)
         If bw.CancellationPending Then e.Cancel = True
     End Sub
@@ -91,6 +108,7 @@ Public Class LocalProcess
         ElseIf e.Cancelled Then
             RaiseEvent JustDoWorkCompleted(Nothing, True)
         Else
+            If TypeOf e.Result Is DataSet Then RaiseEvent DataSetLoaded(CType(e.Result, DataSet))
             RaiseEvent JustDoWorkCompleted(e.Result, False)
         End If
         RaiseEvent AsyncOperationEnd()

@@ -41,6 +41,25 @@ Public Class UI
         End Get
     End Property
 
+    ''' <summary>
+    ''' Ukaze uvnitr ovladaciho prvku Owner pruh s textem, dokud bezi proces na pozadi
+    ''' (InsideProgressHide ho skryje).
+    ''' </summary>
+    Public Shared Sub InsideProgressShow(ByVal Owner As Control, ByVal Process As ThreadProcessing.LocalProcess, Optional ByVal Text As String = "")
+        InsideProgressHide(Owner)
+        Dim Pruh As New Label With {.Name = "InsideProgress", .Dock = DockStyle.Top, .Height = 24, .TextAlign = ContentAlignment.MiddleCenter,
+                                    .Text = If(Text = "", Process.Description, Text) & " ...", .BackColor = SystemColors.Info}
+        Owner.Controls.Add(Pruh)
+        Pruh.BringToFront()
+    End Sub
+
+    ''' <summary>Skryje pruh InsideProgressShow.</summary>
+    Public Shared Sub InsideProgressHide(ByVal Owner As Control)
+        For Each c As Control In Owner.Controls.Find("InsideProgress", False)
+            Owner.Controls.Remove(c) : c.Dispose()
+        Next
+    End Sub
+
     Public Shared Sub MultitaskHide()
         If iMultitask IsNot Nothing AndAlso Not iMultitask.IsDisposed Then iMultitask.Close()
         iMultitask = Nothing

@@ -1,0 +1,16 @@
+Partial Public Class CoreOld
+    ''' <summary>
+    ''' Razeni polozek ciselniku pri plneni seznamu (Ciselnik.FillList): bez razeni, nebo podle
+    ''' zobrazeneho sloupce.
+    ''' </summary>
+    Public Enum enums_CntrSortType
+        stNone = -1
+        stText = 1
+    End Enum
+
+    ''' <summary>Smer razeni polozek ciselniku.</summary>
+    Public Enum enums_CntrSortOrder
+        soAscending = 1
+        soDescending = 2
+    End Enum
+End Class

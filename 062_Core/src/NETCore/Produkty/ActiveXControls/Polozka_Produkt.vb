@@ -1,0 +1,90 @@
+Namespace NETCore.Produkty.ActiveXControls
+''' <summary>
+''' Vyber skupiny zbozi (SKLAD_Produkty) podle kodu zbozi: po zadani kodu (Enter nebo opusteni
+''' pole) najde skupinu a drzi jeji ID (IDSkupina, -1 = zadna); nastavene ID ukaze kod a znacku.
+''' </summary>
+Public Class Polozka_Produkt
+    Inherits System.Windows.Forms.UserControl
+
+    Public WithEvents txt_KodZbozi As New TextBox
+    Private ReadOnly lblPopis As New Label With {.AutoSize = False, .TextAlign = ContentAlignment.MiddleLeft}
+    Private ReadOnly lblNazev As New Label With {.AutoSize = False, .TextAlign = ContentAlignment.MiddleLeft}
+    Private iIDSkupina As Integer = -1
+
+    Public Sub New()
+        lblPopis.SetBounds(0, 2, 100, 18)
+        txt_KodZbozi.SetBounds(102, 0, 150, 20)
+        lblNazev.SetBounds(256, 2, 300, 18)
+        Controls.AddRange(New Control() {lblPopis, txt_KodZbozi, lblNazev})
+        Size = New Size(560, 22)
+    End Sub
+
+    Public Property ProductLabel As String
+        Get
+            Return lblPopis.Text
+        End Get
+        Set(ByVal value As String)
+            lblPopis.Text = value
+        End Set
+    End Property
+
+    Public Property IDSkupina As Integer
+        Get
+            Return iIDSkupina
+        End Get
+        Set(ByVal value As Integer)
+            iIDSkupina = If(value > 0, value, -1)
+            txt_KodZbozi.Text = "" : lblNazev.Text = ""
+            If iIDSkupina = -1 Then Exit Property
+            Dim cm As New SqlCommand("SELECT Kod_Zbozi, TecDoc_BrandName FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", iIDSkupina)
+                Using rd As SqlDataReader = cm.ExecuteReader
+                    If rd.Read Then txt_KodZbozi.Text = Trim(rd("Kod_Zbozi") & "") : lblNazev.Text = Trim(rd("TecDoc_BrandName") & "")
+                End Using
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
+
+    Public Property GetPodprodukt As Boolean
+    Public Property HledatProdukty As Boolean
+    Public Property IDDodavatel As Integer = -1
+    Public Property IDPodprodukt As Integer = -1
+    Public Property IDSklad As Integer = -1
+    Public Property ViewAddButton As Boolean = True
+    Public Property ViewClearButton As Boolean = True
+    Public Property ViewEditButton As Boolean = True
+    Public Property ViewFindButton As Boolean = True
+    Public Property isReadOnly As Boolean
+        Get
+            Return txt_KodZbozi.ReadOnly
+        End Get
+        Set(ByVal value As Boolean)
+            txt_KodZbozi.ReadOnly = value
+        End Set
+    End Property
+
+    Private Sub Najit()
+        Dim Kod As String = Trim(txt_KodZbozi.Text)
+        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod ORDER BY ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Kod", Kod)
+            Dim o As Object = cm.ExecuteScalar
+            IDSkupina = If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+            If iIDSkupina = -1 Then txt_KodZbozi.Text = Kod
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    Private Sub txt_KodZbozi_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt_KodZbozi.KeyDown
+        If e.KeyCode = Keys.Enter Then Najit()
+    End Sub
+
+    Private Sub txt_KodZbozi_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles txt_KodZbozi.Validated
+        Najit()
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,11 @@
+Namespace NETCore.Produkty.Enums
+''' <summary>
+''' Typ karty produktu (SKLAD_Produkty.ID_Typ), s hodnotami InterfaceDefinition.Produkty.Enums.TypKarty
+''' (011); Vyrobci_skupiny je skupina zalozena z cisla vyrobce.
+''' </summary>
+Public Enum TypKarty
+    _unknown = -1
+    Produkt = 1
+    Vyrobci_skupiny = 7
+End Enum
+End Namespace
