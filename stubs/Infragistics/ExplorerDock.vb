@@ -326,6 +326,12 @@ Namespace Infragistics.Win.UltraWinExplorerBar
 
     Public Class UltraExplorerBar
         Inherits TreeView
+        Implements ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Public Event ItemClick As EventHandler(Of ItemEventArgs)
         Public Event ItemAdded As EventHandler(Of ItemEventArgs)
         Public Event ItemRemoved As EventHandler(Of ItemEventArgs)
@@ -563,6 +569,12 @@ Namespace Infragistics.Win.UltraWinDock
     ''' <summary>Keeps the dockable panes of a form (their controls stay where they are docked) and the settings.</summary>
     Public Class UltraDockManager
         Inherits Component
+        Implements ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Public Event InitializePane As EventHandler(Of InitializePaneEventArgs)
         Public Event InitializeNavigatorItem As EventHandler(Of InitializeNavigatorItemEventArgs)
         Public Event BeforeNavigatorDisplayed As EventHandler(Of BeforeNavigatorDisplayedEventArgs)

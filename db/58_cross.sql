@@ -1,0 +1,126 @@
+-- Cross references (057): OE numbers of manufacturers (CROSS_Oem), the manufacturers
+-- (CROSS_Vyrobci) and their types, the links of OE numbers to product groups (CROSS_Connection),
+-- breakdowns of a whole into parts (CROSS_Rozklady), technical properties (CROSS_Vlastnosti,
+-- std_Vlastnosti_Produkty, SKLAD_CIS_Vlastnosti) and import sessions.
+
+-- Groups (SKLAD_Produkty rows of level 1) as the cross screens read them (ID_Nazev, ID_Level and
+-- Nazev_2 come from 50_astzalohy.sql).
+ALTER TABLE SKLAD_Produkty ADD ID_Sortiment int NULL, Archivace int NULL, Popis nvarchar(250) NULL
+GO
+
+CREATE TABLE CROSS_CIS_TypyVyrobcu (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL
+)
+GO
+
+CREATE TABLE CROSS_Vyrobci (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    ID_Typ int NULL,
+    TecDocBrandID int NULL
+)
+GO
+
+-- OEM_Cislo_EX1/EX2: the number without spaces, dots, dashes and slashes, as the search compares it.
+CREATE TABLE CROSS_Oem (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    OEM_Cislo nvarchar(35) NULL,
+    OEM_Cislo_EX1 nvarchar(35) NULL,
+    OEM_Cislo_EX2 nvarchar(35) NULL,
+    ID_Vyrobce int NULL,
+    ID_Nazev int NULL,
+    Nazev_2 nvarchar(150) NULL,
+    Poznamka nvarchar(250) NULL,
+    ID_Import int NULL,
+    Archivace int NULL
+)
+GO
+
+CREATE TABLE CROSS_Connection (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Oem int NULL,
+    ID_Produkt int NULL,
+    ID_Import int NULL
+)
+GO
+
+-- ID_Typ_Celek / ID_Typ_Dil: 1 a group (own number), 2 an OE number.
+CREATE TABLE CROSS_Rozklady (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Celek int NULL,
+    ID_Typ_Celek int NULL,
+    ID_Dil int NULL,
+    ID_Typ_Dil int NULL,
+    Privlastek nvarchar(25) NULL,
+    ID_Privlastek int NULL
+)
+GO
+
+CREATE TABLE SKLAD_CIS_Nazvy_Privlastky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    Privlastek nvarchar(100) NULL
+)
+GO
+
+CREATE TABLE SKLAD_CIS_Vlastnosti (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    ID_Sortiment int NULL,
+    ID_MernaJadnotka int NULL
+)
+GO
+
+-- ID_Produkt_Typ: 1 a product group, 2 an OE number.
+CREATE TABLE CROSS_Vlastnosti (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Produkt int NULL,
+    ID_Produkt_Typ int NULL,
+    ID_Vlastnost int NULL,
+    Hodnota_Text nvarchar(250) NULL,
+    Hodnota_Cislo float NULL,
+    ID_MernaJednotka int NULL
+)
+GO
+
+CREATE TABLE std_Vlastnosti_Produkty (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Produkt int NULL,
+    ID_Vlastnost int NULL,
+    Hodnota_Text nvarchar(250) NULL,
+    Hodnota_Cislo float NULL
+)
+GO
+
+-- Import sessions (Core.NETCore.Import.ImportSessions) and the cross imports' own (CROSS_Import).
+CREATE TABLE SYSTEM_ImportSessions (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(150) NULL,
+    Poznamka nvarchar(250) NULL,
+    Soubor nvarchar(250) NULL,
+    ID_Uzivatel int NULL,
+    Zacatek datetime NULL,
+    Konec datetime NULL
+)
+GO
+
+CREATE TABLE CROSS_Import (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(150) NULL,
+    Poznamka nvarchar(250) NULL,
+    Soubor nvarchar(250) NULL,
+    Datum datetime NULL,
+    ID_Uzivatel int NULL,
+    Zacatek datetime NULL,
+    Konec datetime NULL
+)
+GO
+
+-- Manufacturer types: the manufacturer dialog preselects the third.
+SET IDENTITY_INSERT CROSS_CIS_TypyVyrobcu ON
+INSERT INTO CROSS_CIS_TypyVyrobcu (ID, Nazev) VALUES (1, N'Výrobce vozidel (OE)')
+INSERT INTO CROSS_CIS_TypyVyrobcu (ID, Nazev) VALUES (2, N'Výrobce dílů')
+INSERT INTO CROSS_CIS_TypyVyrobcu (ID, Nazev) VALUES (3, N'Ostatní')
+SET IDENTITY_INSERT CROSS_CIS_TypyVyrobcu OFF
+GO

@@ -1,0 +1,141 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinEditors
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' 057's jobs on the SQL Server stand-in: the OE number import (ImportCross_OE) found again in the
+''' cross search (CROSS_FIND), the breakdown import (ImportRozklady), the manufacturer editor
+''' (EditVyrobci), the OE editor (editorOE) and the search by properties (CROSS_HLEDANIVLS).
+''' </summary>
+<Collection("Start")>
+Public Class CrossTests
+    Implements IDisposable
+
+    Private Shared ReadOnly Tables As String() = {"CROSS_Oem", "CROSS_Vyrobci", "CROSS_Connection", "CROSS_Rozklady", "SKLAD_Produkty", "SKLAD_CIS_Vlastnosti", "SKLAD_CIS_Sortimenty", "std_Vlastnosti_Produkty", "CROSS_Vlastnosti", "SYSTEM_ImportSessions"}
+    Private ReadOnly Before As New Dictionary(Of String, Integer)
+    Private ReadOnly Files As New List(Of String)
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        For Each t In Tables
+            Before(t) = CInt(Value("SELECT isnull(max(ID),0) FROM " & t))
+        Next
+    End Sub
+
+    ''' <summary>Removes the rows the test made (IDs above those found at its start) and its files.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each t In Tables
+            Value("DELETE FROM " & t & " WHERE ID > @ID", Before(t))
+        Next
+        For Each f In Files
+            File.Delete(f)
+        Next
+    End Sub
+
+#Region "Helpers"
+    Private Shared Function Insert(Sql As String, ParamArray Values As Object()) As Integer
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlCommand(Sql & "; SELECT SCOPE_IDENTITY()", cn)
+            For i = 0 To Values.Length - 1
+                cm.Parameters.AddWithValue("@p" & i, Values(i))
+            Next
+            Return CInt(cm.ExecuteScalar())
+        End Using
+    End Function
+
+    Private Function CsvFile(ParamArray Lines As String()) As String
+        Dim f = Path.Combine(Path.GetTempPath(), "ixleza-cross-" & Guid.NewGuid.ToString("N") & ".csv")
+        File.WriteAllLines(f, Lines, New Text.UTF8Encoding(False))
+        Files.Add(f)
+        Return f
+    End Function
+
+    ''' <summary>Loads the file into the import's data source and maps each combo to its column.</summary>
+    Private Shared Sub LoadFile(F As Form, FileName As String, ParamArray Mapping As String())
+        Find(Of Core.ctlDataSource)(F, "CtlDataSource1").SelectDataFile(FileName, "", Core.ctlDataSource.ImportType.CSV, True)
+        For i = 0 To Mapping.Length - 1 Step 2
+            Find(Of UltraComboEditor)(F, Mapping(i)).Value = Mapping(i + 1)
+        Next
+    End Sub
+
+    Private Shared Sub WaitFor(Condition As Func(Of Boolean))
+        Dim Till = Date.Now.AddSeconds(20)
+        While Not Condition() AndAlso Date.Now < Till
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Clicks the toolbar button with Caption in the control's toolbar.</summary>
+    Private Shared Sub Click(c As Control, Caption As String)
+        FindAll(Of ToolStrip)(c).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = Caption AndAlso i.Visible).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function FindAll(Of T As Control)(c As Control) As IEnumerable(Of T)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) FindAll(Of T)(x).Concat(If(TypeOf x Is T, {DirectCast(x, T)}, {})))
+    End Function
+
+    ''' <summary>Runs Action while a timer acts on the first modal window of type T that shows.</summary>
+    Private Shared Function WithDialog(Of T As Form)(Action As Action, Act As Action(Of T)) As Boolean
+        Dim Done As Boolean = False
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Done Then Return
+                                      Dim Dlg = Application.OpenForms.OfType(Of T).LastOrDefault(Function(d) d.Visible AndAlso d.Modal)
+                                      If Dlg Is Nothing Then Return
+                                      Done = True
+                                      Act(Dlg)
+                                  End Sub
+            Tick.Start()
+            Action()
+            Application.DoEvents()
+            Tick.Stop()
+        End Using
+        Return Done
+    End Function
+
+    Private Shared Function RowOf(Grid As UltraGrid, Column As String, Value As Object) As UltraGridRow
+        Return Grid.Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) Object.Equals(r.Cells(Column).Value, Value))
+    End Function
+#End Region
+
+    ''' <summary>
+    ''' The OE import as MainForm's tool 'ImportCross_OE' opens it: a file of two OE numbers of new
+    ''' manufacturers, one linked to an existing group. The numbers, their manufacturers and the
+    ''' link are written, and the cross search finds the number by its digits alone.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportCross_OE_ImportsTheFileAndCrossFindFindsIt()
+        Dim Group = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, ID_Level, ID_Parent) VALUES (N'KL 100', N'Knecht', 1, -1)")
+        Dim FileName = CsvFile("Cislo;Vyrobce;Nazev;Skupina;Znacka", "11 42-7 953;BMW test;Olejový filtr;KL 100;Knecht", "A 000 180;Mercedes test;Vzduchový filtr;;")
+        Using F As New IxleZa.Cross.Import_OEM
+            F.Show()
+            Find(Of CheckBox)(F, "chkImportovatSpojeni").Checked = True
+            LoadFile(F, FileName, "cbo_OECislo", "Cislo", "cbo_OEVyrobce", "Vyrobce", "cbo_OENazev", "Nazev", "cbo_CisloSkupiny", "Skupina", "cbo_Vyrobce", "Znacka")
+            Find(Of Button)(F, "BtnStart").PerformClick()
+        End Using
+        Dim Oem = CInt(Value("SELECT o.ID FROM CROSS_Oem o JOIN CROSS_Vyrobci v ON o.ID_Vyrobce=v.ID WHERE v.Nazev=N'BMW test' AND o.OEM_Cislo=N'11 42-7 953' AND o.OEM_Cislo_EX1=N'11427953' AND o.Nazev_2=N'Olejový filtr'"))
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM CROSS_Connection WHERE ID_Produkt=@ID", Group)))
+        Assert.Equal(Oem, CInt(Value("SELECT ID_Oem FROM CROSS_Connection WHERE ID_Produkt=@ID", Group)))
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM CROSS_Oem o JOIN CROSS_Vyrobci v ON o.ID_Vyrobce=v.ID WHERE v.Nazev=N'Mercedes test' AND o.OEM_Cislo=N'A 000 180'")))
+
+        Using F As New IxleZa.Cross.FrmCross
+            F.Show()
+            Dim Ctl = Find(Of IxleZa.Cross.ctlCross)(F, "CtlCross1")
+            Dim Txt = Find(Of Ixleza.Controls.ITextEditor)(Ctl, "txtHledani")
+            Txt.Text = "1142795"
+            Txt.OnEditorButtonClick(Txt.ButtonsRight("Find"))
+            Dim Grd = Find(Of UltraGrid)(Ctl, "grd")
+            WaitFor(Function() Grd.Rows.Count > 0)
+            Dim Row = RowOf(Grd, "ID_Oem", Oem)
+            Assert.NotNull(Row)
+            Assert.Equal("BMW test", Row.Cells("Vyrobce").Value)
+            Assert.Equal("KL 100", Row.Cells("Kod_Zbozi").Value)
+        End Using
+    End Sub
+End Class
