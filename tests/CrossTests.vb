@@ -21,6 +21,8 @@ Public Class CrossTests
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        ' The ADODB connection the screens work through, opened after login as the start does.
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
         For Each t In Tables
             Before(t) = CInt(Value("SELECT isnull(max(ID),0) FROM " & t))
         Next
@@ -137,5 +139,47 @@ Public Class CrossTests
             Assert.Equal("BMW test", Row.Cells("Vyrobce").Value)
             Assert.Equal("KL 100", Row.Cells("Kod_Zbozi").Value)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The manufacturer editor as MainForm's 'EditVyrobci' opens it: 'Nový' in the left list opens
+    ''' the dialog on a new row; the name and type saved there show in the list.
+    ''' </summary>
+    <Fact>
+    Public Sub EditVyrobci_AddsAManufacturer()
+        Using F As New IxleZa.Cross.Editor_Vyrobci
+            F.Show()
+            Application.DoEvents()
+            Dim Left = Find(Of IxleZa.Cross.AX_Cross_Vyrobci)(F, "AX_Cross_Vyrobci1")
+            Assert.True(WithDialog(Of IxleZa.Cross.Add_Vyrobce)(Sub() Click(Left, "Nový"),
+                                                                Sub(D)
+                                                                    Find(Of TextBox)(D, "TxtNazev").Text = "Febi test"
+                                                                    Find(Of UltraComboEditor)(D, "CboTypVyrobce").SelectedIndex = 1
+                                                                    Find(Of Button)(D, "BtnOK").PerformClick()
+                                                                End Sub))
+            Assert.Equal(2, CInt(Value("SELECT ID_Typ FROM CROSS_Vyrobci WHERE Nazev=N'Febi test'")))
+            Assert.NotNull(RowOf(Find(Of UltraGrid)(Left, "Grd"), "Nazev", "Febi test"))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The breakdown import as MainForm's tool 'ImportRozklady' opens it, for an OE number as the
+    ''' whole: each row names the OE number and its manufacturer, the part group with its brand and
+    ''' the part's attribute; a row whose part group is unknown is skipped.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportRozklady_BreaksAnOENumberIntoGroups()
+        Dim Maker = Insert("INSERT INTO CROSS_Vyrobci (Nazev, ID_Typ) VALUES (N'VW test', 1)")
+        Dim Oem = Insert("INSERT INTO CROSS_Oem (OEM_Cislo, OEM_Cislo_EX1, ID_Vyrobce) VALUES (N'1K0 615 301', N'1K0615301', @p0)", Maker)
+        Dim Disc = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, ID_Level, ID_Parent) VALUES (N'BR 200', N'Brembo', 1, -1)")
+        Dim FileName = CsvFile("Celek;Vyrobce;Dil;Znacka;Privlastek", "1K0 615 301;VW test;BR 200;Brembo;přední", "1K0 615 301;VW test;BR 999;Brembo;zadní")
+        Using F As New IxleZa.Cross.Import_Rozklady
+            F.Show()
+            Find(Of RadioButton)(F, "optOECelek").Checked = True
+            LoadFile(F, FileName, "cbo_Skupina", "Celek", "cbo_Znacka", "Vyrobce", "cbo_Skupina_Nahrada", "Dil", "cbo_Znacka_Nahrada", "Znacka", "cboPrivlastek", "Privlastek")
+            Find(Of Button)(F, "BtnStart").PerformClick()
+        End Using
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM CROSS_Rozklady WHERE ID_Celek=@ID", Oem)))
+        Assert.Equal(Disc, CInt(Value("SELECT ID_Dil FROM CROSS_Rozklady WHERE ID_Celek=@ID AND ID_Typ_Celek=2 AND ID_Typ_Dil=1 AND Privlastek=N'přední'", Oem)))
     End Sub
 End Class

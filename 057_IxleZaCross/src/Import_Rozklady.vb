@@ -89,7 +89,7 @@ Public Class Import_Rozklady
                 Znacka2 = Trim(CtlDataSource1.Data(cbo_Znacka_Nahrada.SelectedItem.DisplayText) & "")
 
                 'privlastek jen pokud je zvoleno
-                If cboPrivlastek.SelectedItem.DataValue <> -1 Then
+                If CStr(cboPrivlastek.SelectedItem.DataValue) <> "-1" Then
                     Privlastek = Trim(CtlDataSource1.Data(cboPrivlastek.SelectedItem.DisplayText) & "")
                 End If
 
