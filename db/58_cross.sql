@@ -29,6 +29,7 @@ CREATE TABLE CROSS_Oem (
     OEM_Cislo_EX1 nvarchar(35) NULL,
     OEM_Cislo_EX2 nvarchar(35) NULL,
     ID_Vyrobce int NULL,
+    ID_Vyrobce_Typ int NULL,
     ID_Nazev int NULL,
     Nazev_2 nvarchar(150) NULL,
     Poznamka nvarchar(250) NULL,

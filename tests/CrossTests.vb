@@ -182,4 +182,34 @@ Public Class CrossTests
         Assert.Equal(1, CInt(Value("SELECT count(*) FROM CROSS_Rozklady WHERE ID_Celek=@ID", Oem)))
         Assert.Equal(Disc, CInt(Value("SELECT ID_Dil FROM CROSS_Rozklady WHERE ID_Celek=@ID AND ID_Typ_Celek=2 AND ID_Typ_Dil=1 AND Privlastek=N'přední'", Oem)))
     End Sub
+
+    ''' <summary>
+    ''' The OE editor as MainForm's 'editorOE' opens it: the left panel finds the group by its code
+    ''' and lists its OE numbers; 'Editovat OE číslo' opens the number's card, whose new number is
+    ''' saved with its search form and shows in the list again.
+    ''' </summary>
+    <Fact>
+    Public Sub EditorOE_EditsAnOENumberOfTheGroup()
+        Dim Maker = Insert("INSERT INTO CROSS_Vyrobci (Nazev, ID_Typ) VALUES (N'Audi test', 1)")
+        Dim Oem = Insert("INSERT INTO CROSS_Oem (OEM_Cislo, OEM_Cislo_EX1, ID_Vyrobce, Nazev_2) VALUES (N'06A 115 561', N'06A115561', @p0, N'Olejový filtr')", Maker)
+        Dim Group = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, ID_Level, ID_Parent) VALUES (N'KL 300', N'Mann', 1, -1)")
+        Insert("INSERT INTO CROSS_Connection (ID_Oem, ID_Produkt) VALUES (@p0, @p1)", Oem, Group)
+        Using F As New IxleZa.Cross.frmEditorOE
+            F.Show()
+            Dim Txt = Find(Of UltraTextEditor)(F, "txtLevyBox")
+            Txt.Text = "KL 300"
+            Txt.OnEditorButtonClick(Txt.ButtonsRight("Find"))
+            Dim Grd = Find(Of UltraGrid)(F, "GrdLeft")
+            WaitFor(Function() Grd.Rows.Count > 0)
+            RowOf(Grd, "ID_Oem", Oem).Selected = True
+            Assert.True(WithDialog(Of IxleZa.Cross.Karta_Oem)(Sub() Click(Find(Of Control)(F, "Panel9"), "Editovat OE číslo"),
+                                                              Sub(D)
+                                                                  Find(Of TextBox)(D, "TxtCislo").Text = "06A 115 561 A"
+                                                                  Find(Of Button)(D, "BtnOK").PerformClick()
+                                                              End Sub))
+            Assert.Equal("06A115561A", Value("SELECT OEM_Cislo_EX1 FROM CROSS_Oem WHERE ID=@ID", Oem))
+            WaitFor(Function() RowOf(Grd, "OEM_Cislo", "06A 115 561 A") IsNot Nothing)
+            Assert.NotNull(RowOf(Grd, "OEM_Cislo", "06A 115 561 A"))
+        End Using
+    End Sub
 End Class
