@@ -212,4 +212,31 @@ Public Class CrossTests
             Assert.NotNull(RowOf(Grd, "OEM_Cislo", "06A 115 561 A"))
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The search by properties as MainForm's 'CROSS_HLEDANIVLS' opens it: in an assortment, a
+    ''' property with a text value finds the groups that have it, with the property's value in its
+    ''' own column; a group with another value is left out.
+    ''' </summary>
+    <Fact>
+    Public Sub HledaniVlastnosti_FindsGroupsByAPropertyValue()
+        Dim Sortiment = Insert("INSERT INTO SKLAD_CIS_Sortimenty (Nazev) VALUES (N'Brzdy test')")
+        Dim Prumer = Insert("INSERT INTO SKLAD_CIS_Vlastnosti (Nazev, ID_Sortiment) VALUES (N'Průměr', @p0)", Sortiment)
+        Dim Disc = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, ID_Parent) VALUES (N'BR 400', 1, -1)")
+        Dim Other = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, ID_Parent) VALUES (N'BR 500', 1, -1)")
+        Insert("INSERT INTO std_Vlastnosti_Produkty (ID_Produkt, ID_Vlastnost, Hodnota_Text) VALUES (@p0, @p1, N'velký')", Disc, Prumer)
+        Insert("INSERT INTO std_Vlastnosti_Produkty (ID_Produkt, ID_Vlastnost, Hodnota_Text) VALUES (@p0, @p1, N'malý')", Other, Prumer)
+        Insert("INSERT INTO CROSS_Vlastnosti (ID_Produkt, ID_Produkt_Typ, ID_Vlastnost, Hodnota_Text) VALUES (@p0, 1, @p1, N'312 mm')", Disc, Prumer)
+        Using F As New IxleZa.Cross.FrmHledaniVlastnosti
+            F.Show()
+            Find(Of UltraComboEditor)(F, "CboPodskupiny").Value = Sortiment
+            Find(Of UltraComboEditor)(F, "CboVlastnost_1").Value = Prumer
+            Find(Of TextBox)(F, "TxtHodnota_1").Text = "velký"
+            Find(Of Button)(F, "BtnHledat").PerformClick()
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Assert.Equal(1, Grd.Rows.Count)
+            Assert.Equal("BR 400", Grd.Rows(0).Cells("Kod_Zbozi").Value)
+            Assert.Equal("312 mm", Grd.Rows(0).Cells("VLS_" & Prumer).Value)
+        End Using
+    End Sub
 End Class

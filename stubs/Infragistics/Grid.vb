@@ -359,6 +359,13 @@ Namespace Infragistics.Win.UltraWinGrid
             item.Layout = _layout
             item.Index = List.Count - 1
         End Sub
+        ''' <summary>Band 0 is there also before the grid is bound.</summary>
+        Default Public Overrides ReadOnly Property Item(indexOrKey As Object) As UltraGridBand
+            Get
+                If List.Count = 0 AndAlso TypeOf indexOrKey Is Integer AndAlso CInt(indexOrKey) = 0 Then Return EnsureRoot("")
+                Return MyBase.Item(indexOrKey)
+            End Get
+        End Property
         ''' <summary>The root band (the first one), made when there is none yet.</summary>
         Friend Function EnsureRoot(key As String) As UltraGridBand
             If List.Count > 0 Then Return List(0)
