@@ -239,4 +239,23 @@ Public Class CrossTests
             Assert.Equal("312 mm", Grd.Rows(0).Cells("VLS_" & Prumer).Value)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' An OE number that is there already is not made again: with 'Přepsat názvy' its name is
+    ''' overwritten by the file's.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportCross_OE_OverwritesTheNameOfAnExistingNumber()
+        Dim Maker = Insert("INSERT INTO CROSS_Vyrobci (Nazev, ID_Typ) VALUES (N'Opel test', 1)")
+        Dim Oem = Insert("INSERT INTO CROSS_Oem (OEM_Cislo, OEM_Cislo_EX1, ID_Vyrobce, Nazev_2) VALUES (N'650 403', N'650403', @p0, N'Starý název')", Maker)
+        Dim FileName = CsvFile("Cislo;Vyrobce;Nazev", "650 403;Opel test;Palivový filtr")
+        Using F As New IxleZa.Cross.Import_OEM
+            F.Show()
+            Find(Of CheckBox)(F, "chkPrepsatNazvy").Checked = True
+            LoadFile(F, FileName, "cbo_OECislo", "Cislo", "cbo_OEVyrobce", "Vyrobce", "cbo_OENazev", "Nazev")
+            Find(Of Button)(F, "BtnStart").PerformClick()
+        End Using
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM CROSS_Oem WHERE ID_Vyrobce=@ID", Maker)))
+        Assert.Equal("Palivový filtr", Value("SELECT Nazev_2 FROM CROSS_Oem WHERE ID=@ID", Oem))
+    End Sub
 End Class
