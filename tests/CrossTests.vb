@@ -258,4 +258,30 @@ Public Class CrossTests
         Assert.Equal(1, CInt(Value("SELECT count(*) FROM CROSS_Oem WHERE ID_Vyrobce=@ID", Maker)))
         Assert.Equal("Palivový filtr", Value("SELECT Nazev_2 FROM CROSS_Oem WHERE ID=@ID", Oem))
     End Sub
+
+    ''' <summary>
+    ''' The cross search by group code ('Skupina - číslo') lists the matching groups with their OE
+    ''' numbers, and a group without OE numbers too.
+    ''' </summary>
+    <Fact>
+    Public Sub CrossFind_ByGroupCodeListsGroupsAlsoWithoutOENumbers()
+        Dim Maker = Insert("INSERT INTO CROSS_Vyrobci (Nazev, ID_Typ) VALUES (N'Ford test', 1)")
+        Dim Oem = Insert("INSERT INTO CROSS_Oem (OEM_Cislo, OEM_Cislo_EX1, ID_Vyrobce) VALUES (N'1 883 037', N'1883037', @p0)", Maker)
+        Dim Linked = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, ID_Level, ID_Parent) VALUES (N'KL700', N'Mahle', 1, -1)")
+        Dim Alone = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, ID_Level, ID_Parent) VALUES (N'KL701', N'Mahle', 1, -1)")
+        Insert("INSERT INTO CROSS_Connection (ID_Oem, ID_Produkt) VALUES (@p0, @p1)", Oem, Linked)
+        Using F As New IxleZa.Cross.FrmCross
+            F.Show()
+            Dim Ctl = Find(Of IxleZa.Cross.ctlCross)(F, "CtlCross1")
+            Find(Of UltraComboEditor)(Ctl, "cboRezim").Value = IxleZa.Cross.ctlCross.RezimyHledani.Skupina
+            Dim Txt = Find(Of Ixleza.Controls.ITextEditor)(Ctl, "txtHledani")
+            Txt.Text = "KL70"
+            Txt.OnEditorButtonClick(Txt.ButtonsRight("Find"))
+            Dim Grd = Find(Of UltraGrid)(Ctl, "grd")
+            WaitFor(Function() Grd.Rows.Count >= 2)
+            Assert.Equal(2, Grd.Rows.Count)
+            Assert.Equal("1 883 037", RowOf(Grd, "ID_Skupina", Linked).Cells("Oem_Cislo").Value)
+            Assert.Equal(DBNull.Value, RowOf(Grd, "ID_Skupina", Alone).Cells("Oem_Cislo").Value)
+        End Using
+    End Sub
 End Class
