@@ -94,18 +94,21 @@ CREATE TABLE std_Vlastnosti_Produkty (
 )
 GO
 
--- Import sessions (Core.NETCore.Import.ImportSessions) and the cross imports' own (CROSS_Import).
-CREATE TABLE SYSTEM_ImportSessions (
+-- Import sessions (NETCore.Import.ImportSessions), as db/60_core_b.sql on main makes them: the
+-- imports' sessions. When both files meet, this batch goes (60_core_b.sql holds the table).
+CREATE TABLE IMPORT_Sessions (
     ID int IDENTITY(1,1) PRIMARY KEY,
-    Nazev nvarchar(150) NULL,
-    Poznamka nvarchar(250) NULL,
-    Soubor nvarchar(250) NULL,
+    Nazev nvarchar(200) NULL,
+    Popis nvarchar(500) NULL,
+    Soubor nvarchar(500) NULL,
     ID_Uzivatel int NULL,
-    Zacatek datetime NULL,
-    Konec datetime NULL
+    DatumZahajeni datetime NULL,
+    DatumUkonceni datetime NULL,
+    Vysledek nvarchar(max) NULL
 )
 GO
 
+-- The cross imports' own sessions (ctlCross's import info, mdi's SaveImport).
 CREATE TABLE CROSS_Import (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Nazev nvarchar(150) NULL,

@@ -14,7 +14,7 @@ Imports Infragistics.Win.UltraWinGrid
 Public Class CrossTests
     Implements IDisposable
 
-    Private Shared ReadOnly Tables As String() = {"CROSS_Oem", "CROSS_Vyrobci", "CROSS_Connection", "CROSS_Rozklady", "SKLAD_Produkty", "SKLAD_CIS_Vlastnosti", "SKLAD_CIS_Sortimenty", "std_Vlastnosti_Produkty", "CROSS_Vlastnosti", "SYSTEM_ImportSessions"}
+    Private Shared ReadOnly Tables As String() = {"CROSS_Oem", "CROSS_Vyrobci", "CROSS_Connection", "CROSS_Rozklady", "SKLAD_Produkty", "SKLAD_CIS_Vlastnosti", "SKLAD_CIS_Sortimenty", "std_Vlastnosti_Produkty", "CROSS_Vlastnosti", "IMPORT_Sessions"}
     Private ReadOnly Before As New Dictionary(Of String, Integer)
     Private ReadOnly Files As New List(Of String)
 

@@ -1,31 +1,33 @@
 Namespace NETCore.Import
 ''' <summary>
-''' Relace importu (SYSTEM_ImportSessions): CreateSession zapise zacatek importu a vrati jeho ID,
-''' EndSession zapise konec.
+''' Záznam importů (IMPORT_Sessions): každý import založí relaci se svým názvem, popisem a
+''' souborem a na konci do ní zapíše výsledek; přehled importů (frmPrehledImportu) je ukazuje.
 ''' </summary>
 Public Class ImportSessions
 
-    Public Shared Function CreateSession(ByVal Nazev As String, ByVal Poznamka As String, ByVal Soubor As String) As Integer
-        Dim cm As New SqlCommand("INSERT INTO SYSTEM_ImportSessions (Nazev, Poznamka, Soubor, ID_Uzivatel, Zacatek) VALUES (@Nazev, @Poznamka, @Soubor, @ID_Uzivatel, getdate()) SELECT SCOPE_IDENTITY()", Database.Connection)
+    ''' <summary>Založí relaci importu přihlášeného uživatele a vrátí její ID.</summary>
+    Public Shared Function CreateSession(ByVal Nazev As String, ByVal Popis As String, ByVal Soubor As String) As Integer
+        Dim cmd As New SqlCommand("INSERT INTO IMPORT_Sessions (Nazev, Popis, Soubor, ID_Uzivatel, DatumZahajeni) VALUES (@Nazev, @Popis, @Soubor, @ID_Uzivatel, getdate()); SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
-            cm.Parameters.AddWithValue("@Nazev", Nazev & "")
-            cm.Parameters.AddWithValue("@Poznamka", Poznamka & "")
-            cm.Parameters.AddWithValue("@Soubor", Soubor & "")
-            cm.Parameters.AddWithValue("@ID_Uzivatel", If(CurrentConnection.mdCurrent.User Is Nothing, -1, CurrentConnection.mdCurrent.User.ID))
-            Return CInt(cm.ExecuteScalar)
+            cmd.Parameters.AddWithValue("@Nazev", Nazev & "")
+            cmd.Parameters.AddWithValue("@Popis", Popis & "")
+            cmd.Parameters.AddWithValue("@Soubor", Soubor & "")
+            cmd.Parameters.AddWithValue("@ID_Uzivatel", Global.Core.CurrentConnection.mdCurrent.User.ID)
+            Return CInt(cmd.ExecuteScalar())
         Finally
-            Database.Close(cm)
+            Database.Close(cmd)
         End Try
     End Function
 
-    Public Shared Sub EndSession(ByVal IDSession As Integer, ByVal Poznamka As String)
-        Dim cm As New SqlCommand("UPDATE SYSTEM_ImportSessions SET Konec=getdate(), Poznamka=CASE WHEN @Poznamka='' THEN Poznamka ELSE @Poznamka END WHERE ID=@ID", Database.Connection)
+    ''' <summary>Ukončí relaci: čas ukončení a výsledek importu.</summary>
+    Public Shared Sub EndSession(ByVal ID As Integer, ByVal Vysledek As String)
+        Dim cmd As New SqlCommand("UPDATE IMPORT_Sessions SET DatumUkonceni=getdate(), Vysledek=@Vysledek WHERE ID=@ID", Database.Connection)
         Try
-            cm.Parameters.AddWithValue("@Poznamka", Poznamka & "")
-            cm.Parameters.AddWithValue("@ID", IDSession)
-            cm.ExecuteNonQuery()
+            cmd.Parameters.AddWithValue("@Vysledek", Vysledek & "")
+            cmd.Parameters.AddWithValue("@ID", ID)
+            cmd.ExecuteNonQuery()
         Finally
-            Database.Close(cm)
+            Database.Close(cmd)
         End Try
     End Sub
 
