@@ -96,6 +96,11 @@ Public Class IFormButton
         Silver = 1
         Blue = 2
         SeaGrass = 3
+        ' Jmena modelu z designeru jinych verzi ovladace.
+        [Default] = Silver
+        Office2007 = Blue
+        Office12 = Blue
+        VS2010 = SeaGrass
     End Enum
 
     Public Enum ButtonState

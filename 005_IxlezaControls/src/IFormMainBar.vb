@@ -877,6 +877,11 @@ Public Class IFormMainBar
         LastCompleteYear = 14
         CurrentMonth = 20
         ThisYear = 21
+        ' Jmena rozsahu z designeru jinych verzi ovladace.
+        Today = LastDay
+        ThisWeek = LastWeek
+        StartMonth = CurrentMonth
+        CurrentYear = ThisYear
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -26,4 +26,12 @@ Public Enum SearchOptions
     ''' Full-text search: the stored value contains the entered value (the same as Contains)
     ''' </summary>
     Fulltext = Contains
+    ''' <summary>
+    ''' Names that designers of other versions of the bar write; they search as the bar's default,
+    ''' StartWith.
+    ''' </summary>
+    StartsFrom = StartWith
+    InHeader = StartWith
+    DateRange = StartWith
+    OptionsToolsFilter = StartWith
 End Enum

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports Ixleza.Controls
-Imports Ixleza._7.Core.CurrentConnection
+Imports Core.CurrentConnection
 Imports UIShared = Infragistics.Win.Misc
 
 
@@ -158,10 +158,10 @@ Public Class ProjectCore
 
         Public Shared Sub Add(ByVal Owner As IForm)
             Dim ID As Integer
-            Dim IDPartner As Integer = Ixleza._7.Core.NETCore.Partneri.Partner.GetNew.List
+            Dim IDPartner As Integer = Core.NETCore.Partneri.Partner.GetNew.List
 
             If IDPartner > 0 Then
-                ID = Ixleza._7.Core.NETCore.Project.Item.Create(IDPartner, Ixleza._7.Core.CurrentConnection.mdCurrent.User.ID, -1, -1, 0, "", "", 1, -1)
+                ID = Core.NETCore.Project.Item.Create(IDPartner, Core.CurrentConnection.mdCurrent.User.ID, -1, -1, 0, "", "", 1, -1)
                 Dim frm As New AddItem(ID, -1, True)
                 Owner.ChildManager.ShowForm(frm)
             End If
@@ -172,7 +172,7 @@ Public Class ProjectCore
             Dim ID As Integer
 
             If IDPartner > 0 Then
-                ID = Ixleza._7.Core.NETCore.Project.Item.Create(IDPartner, Ixleza._7.Core.CurrentConnection.mdCurrent.User.ID, -1, -1, 0, "", "", 1, -1)
+                ID = Core.NETCore.Project.Item.Create(IDPartner, Core.CurrentConnection.mdCurrent.User.ID, -1, -1, 0, "", "", 1, -1)
                 Dim frm As New AddItem(ID, -1, True)
                 Owner.ChildManager.ShowForm(frm)
             End If
@@ -182,11 +182,11 @@ Public Class ProjectCore
             Dim ID As Integer
             Dim iDPartner As Integer
 
-            iDPartner = Ixleza._7.Core.NETCore.CRM.CRMItem.Get_Partner(IDCRMItem)
+            iDPartner = Core.NETCore.CRM.CRMItem.Get_Partner(IDCRMItem)
 
 
             If iDPartner > 0 Then
-                ID = Ixleza._7.Core.NETCore.Project.Item.Create(iDPartner, Ixleza._7.Core.CurrentConnection.mdCurrent.User.ID, , , , , , , IDCRMItem)
+                ID = Core.NETCore.Project.Item.Create(iDPartner, Core.CurrentConnection.mdCurrent.User.ID, , , , , , , IDCRMItem)
                 Dim frm As New AddItem(ID, -1, True)
                 Owner.ChildManager.ShowForm(frm)
             End If

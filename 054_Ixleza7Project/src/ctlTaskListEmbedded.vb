@@ -3,7 +3,7 @@ Imports Infragistics
 Imports Infragistics.Win
 Imports Infragistics.Win.UltraWinGrid
 
-Imports ProjectCore
+Imports Ixleza._7.Project.ProjectCore
 Imports Core.Language
 Imports VB = Microsoft.VisualBasic
 Imports Core.NETCore
@@ -727,7 +727,7 @@ Public Class ctlTaskListEmbedded
         Case "Add" 'Novy
             ProjectTasks.AddFromCRM(Me.ParentForm, iIDCRMItem)
         Case "Delete"
-            If Not (Controls.UI.MsgboxTranslated("Opravdu odstranit označené záznamy?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes) Then
+            If Not (Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit označené záznamy?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes) Then
                 Exit Sub
             End If
             ' TaskID carries the same value as ID. The list is reloaded only when Delete returns

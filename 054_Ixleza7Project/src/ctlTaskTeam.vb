@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
-Imports Ixleza._7.Core
-Imports Ixleza._7.Core.NETCore
+Imports Core
+Imports Core.NETCore
 
 ''' <summary>
 ''' Double-clicking the control in the designer creates an OnEdit handler.

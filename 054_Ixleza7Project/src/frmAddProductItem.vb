@@ -1,6 +1,5 @@
 Imports Core.NETCore.UI
 Imports Core.NETCore
-Imports Core.Shared
 Imports InterfaceDefinition
 
 Public Class frmAddProductItem
@@ -58,11 +57,11 @@ Public Class frmAddProductItem
 
                 If OpenMode = Ixleza.Controls.Enums.OpenModeList.Insert_New_Row Then
                     CtlProductItemPrice1.Nacist(ID, False, iIDMena, iIDMenaCizi, _
-                                                Core.Shared.WorldRegions.ExchangeRates.GetExchnageRate2(WorldRegions.ExchangeRates.UsingTypes.DateAndRange, iIDMenaCizi, iIDPartner).exRate, _
+                                                Core.Shared.WorldRegions.ExchangeRates.GetExchnageRate2(Core.Shared.WorldRegions.ExchangeRates.UsingTypes.DateAndRange, iIDMenaCizi, iIDPartner).exRate, _
                                                  IIf(OpenMode = Ixleza.Controls.Enums.OpenModeList.Insert_New_Row, True, False), Core.Setting.SettingForMenaKurz.RateDivide, iIDPartner)
                 Else
                     CtlProductItemPrice1.Nacist(ID, False, iIDMena, iIDMenaCizi, _
-                                                Core.Shared.WorldRegions.ExchangeRates.GetExchnageRate2(WorldRegions.ExchangeRates.UsingTypes.DateAndRange, iIDMenaCizi, iIDPartner).exRate, _
+                                                Core.Shared.WorldRegions.ExchangeRates.GetExchnageRate2(Core.Shared.WorldRegions.ExchangeRates.UsingTypes.DateAndRange, iIDMenaCizi, iIDPartner).exRate, _
                                                  IIf(OpenMode = Ixleza.Controls.Enums.OpenModeList.Insert_New_Row, True, False), Core.Setting.SettingForMenaKurz.RateDivide, iIDPartner)
                 End If
             End If

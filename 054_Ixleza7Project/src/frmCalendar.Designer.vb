@@ -64,7 +64,7 @@ Partial Class frmCalendar
         Me.UltraTabPageControl1 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
         Me.CtlTaskPreview1 = New Ixleza._7.Project.ctlTaskPreview()
         Me.UltraTabPageControl2 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
-        Me.CtlEventsList1 = New Ixleza._7.Project.ctlEventsList()
+        Me.CtlEventsList1 = New Ixleza._7.Project.ctlTodayEvents()
         Me.UltraTabPageControl3 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
         Me.ViewMonth = New Infragistics.Win.UltraWinSchedule.UltraMonthViewSingle()
         Me.ProjectCalendar = New Infragistics.Win.UltraWinSchedule.UltraCalendarInfo(Me.components)
@@ -498,6 +498,6 @@ End Sub
     Friend WithEvents UltraTabPageControl7 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents UltraTabPageControl8 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents CtlTaskPreview1 As ctlTaskPreview
-    Friend WithEvents CtlEventsList1 As ctlEventsList
+    Friend WithEvents CtlEventsList1 As ctlTodayEvents
     Friend WithEvents IFormButton1 As Ixleza.Controls.IFormButton
 End Class

@@ -574,6 +574,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property DefaultCellValue As String
         Public Property LockedWidth As Boolean
         Public Property ProportionalResize As Boolean
+        ''' <summary>The control that edits the column's cells (kept; cells edit in the grid's own editor).</summary>
+        Public Property EditorComponent As Object
         Public Sub New(key As String)
             Me.Key = key
             Header = New ColumnHeader With {.Column_ = Me}
@@ -848,6 +850,8 @@ Namespace Infragistics.Win.UltraWinGrid
 
     ''' <summary>A row of the grid, kept for one DataGridView row.</summary>
     Public Class UltraGridRow
+        ''' <summary>Whether the row hides its preview (description) area.</summary>
+        Public Property AutoPreviewHidden As Boolean = True
         Friend ReadOnly Grid As UltraGrid
         Friend ReadOnly Shown As DataGridViewRow
         Friend Sub New(grid As UltraGrid, shown As DataGridViewRow)
@@ -1034,6 +1038,8 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return _grid.BaseRows.Count - If(_grid.AllowUserToAddRows AndAlso _grid.BaseRows.Count > 0, 1, 0)
             End Get
         End Property
+        ''' <summary>The rows fixed at the top (pinned) of the rows.</summary>
+        Public ReadOnly Property FixedRows As New FixedRowsCollection
         Public ReadOnly Property VisibleRowCount As Integer
             Get
                 Return VisibleRows.Count

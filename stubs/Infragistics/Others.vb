@@ -535,6 +535,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property Format As String
         Public Property Tag As Object
         Public Property AutoSizeMode As ColumnAutoSizeMode
+        Public Property Sorting As Sorting
         Public Property HeaderAppearance As New Appearance
         Public Property SubItemAppearance As New Appearance
     End Class
@@ -773,6 +774,8 @@ Namespace Infragistics.Win.UltraWinListView
         Public Event ItemDoubleClick As EventHandler(Of ItemDoubleClickEventArgs)
         Public Event ItemActivated As EventHandler(Of ItemActivatedEventArgs)
         Public Event ItemCheckStateChanging As EventHandler(Of ItemCheckStateChangingEventArgs)
+        Public Event ItemCheckStateChanged As EventHandler(Of ItemCheckStateChangedEventArgs)
+        Public Event ItemActivating As EventHandler(Of ItemActivatingEventArgs)
         Public Sub New()
             Items = New ItemsCollection(MyBase.Items)
             SelectedItems = New SelectedItemsCollection(MyBase.SelectedItems)
@@ -801,6 +804,26 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property UseOsThemes As DefaultableBoolean
         Public Property TextRenderingMode As TextRenderingMode
         Public Property DrawFilter As IUIElementDrawFilter
+        Public Shadows ReadOnly Property Groups As UltraListViewGroupsCollection
+            Get
+                Return New UltraListViewGroupsCollection(MyBase.Groups)
+            End Get
+        End Property
+        Private _updating As Integer
+        ''' <summary>True between BeginUpdate and EndUpdate.</summary>
+        Public ReadOnly Property IsUpdating As Boolean
+            Get
+                Return _updating > 0
+            End Get
+        End Property
+        Public Shadows Sub BeginUpdate()
+            _updating += 1
+            MyBase.BeginUpdate()
+        End Sub
+        Public Shadows Sub EndUpdate()
+            If _updating > 0 Then _updating -= 1
+            MyBase.EndUpdate()
+        End Sub
         Public Property MainColumnText As String
         Public Property GroupHeaderMargins As New Margins
         Public Property GroupAppearance As New Appearance
@@ -856,11 +879,20 @@ Namespace Infragistics.Win.UltraWinListView
             If a.Cancel Then e.NewValue = e.CurrentValue
             MyBase.OnItemCheck(e)
         End Sub
+        Protected Overrides Sub OnItemChecked(e As ItemCheckedEventArgs)
+            MyBase.OnItemChecked(e)
+            RaiseEvent ItemCheckStateChanged(Me, New ItemCheckStateChangedEventArgs(CType(e.Item, UltraListViewItem)))
+        End Sub
         Protected Overrides Sub OnDoubleClick(e As EventArgs)
             MyBase.OnDoubleClick(e)
             If ActiveItem IsNot Nothing Then RaiseEvent ItemDoubleClick(Me, New ItemDoubleClickEventArgs(ActiveItem))
         End Sub
         Protected Overrides Sub OnItemActivate(e As EventArgs)
+            If ActiveItem IsNot Nothing Then
+                Dim a As New ItemActivatingEventArgs(ActiveItem)
+                RaiseEvent ItemActivating(Me, a)
+                If a.Cancel Then Return
+            End If
             MyBase.OnItemActivate(e)
             If ActiveItem IsNot Nothing Then RaiseEvent ItemActivated(Me, New ItemActivatedEventArgs(ActiveItem))
         End Sub

@@ -55,6 +55,9 @@ Namespace Infragistics.Win.UltraWinToolbars
     Public Enum PropertyIds
         DockWithinContainer = 1 : Tools : Toolbars : Caption : Visible : Enabled : Checked : Value
     End Enum
+    Public Enum StateButtonToolbarDisplayStyle
+        [Default] = 0 : Glyph : Inherit
+    End Enum
     Public Enum StateButtonMenuDisplayStyle
         [Default] = 0 : DisplayCheckmark : DisplayToolImage
         Inherit
@@ -268,6 +271,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Private _checked As Boolean
         Private _set As OptionSet
         Public Property MenuDisplayStyle As StateButtonMenuDisplayStyle
+        Public Property ToolbarDisplayStyle As StateButtonToolbarDisplayStyle
         Public Property OptionSet As OptionSet
             Get
                 Return CType(Root, StateButtonTool)._set
@@ -463,6 +467,10 @@ Namespace Infragistics.Win.UltraWinToolbars
     Public Class OptionSet
         Public Sub New(allowAllUp As Boolean, key As String)
             Me.AllowAllUp = allowAllUp : Me.Key = key
+        End Sub
+        ''' <summary>An option set with its key, whose buttons cannot all be up.</summary>
+        Public Sub New(key As String)
+            Me.New(False, key)
         End Sub
         Public Property AllowAllUp As Boolean
         Public ReadOnly Property Key As String

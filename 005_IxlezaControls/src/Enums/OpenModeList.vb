@@ -5,5 +5,9 @@ Namespace Enums
     Public Enum OpenModeList
         _New = 1
         _Edit = 2
+        ' Names that the parts use for the same modes.
+        [New] = _New
+        Insert_New_Row = _New
+        Update = _Edit
     End Enum
 End Namespace

@@ -32,6 +32,8 @@ Public Class ExchangeRates
         Agreement = 600
         InternalDocument = 700
         OtherDocuments = 800
+        ' The use that parts name DateAndRange: the base rate by date and the configured period.
+        DateAndRange = _base
     End Enum
 
     ''' <summary>

@@ -16,6 +16,13 @@ Public Class FilesView
     ''' <summary>Druh dokladu, jehoz prilohy se zobrazuji.</summary>
     Public Property IDTypDokumentu As IO.Files.Enums.AttachDocType = CType(-1, IO.Files.Enums.AttachDocType)
 
+    ''' <summary>Pocet nactenych priloh.</summary>
+    Public ReadOnly Property ItemsCount As Integer
+        Get
+            Return iList.Items.Count
+        End Get
+    End Property
+
     ''' <summary>Nacte prilohy dokladu ID daneho druhu; s ID -1 je seznam prazdny.</summary>
     Public Sub Nacist(ByVal ID As Integer, ByVal Typ As IO.Files.Enums.AttachDocType)
         IDDokument = ID

@@ -29,6 +29,20 @@ Public Class UI
     End Function
 
     ''' <summary>
+    ''' Naplni seznam osobami daneho druhu (GetList) se jmeny; s PrazdnaPolozka je prvni polozka -1.
+    ''' Vybere Selected, jinak prvni polozku.
+    ''' </summary>
+    Public Shared Sub FillListOfUsers(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer, ByVal Typ As Enums.UserTypes, ByVal PrazdnaPolozka As Boolean, ByVal VcetneArchivovanych As Boolean, ByVal VcetneSkrytych As Boolean)
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(-1, " ")
+        For Each ID As Integer In GetList(Typ, VcetneArchivovanych, VcetneSkrytych)
+            Cbo.Items.Add(ID, User.JmenoUzivatele(ID, ""))
+        Next
+        Cbo.Value = Selected
+        If Cbo.SelectedIndex < 0 AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>
     ''' Zepta se prihlaseneho uzivatele na heslo; True, kdyz zadane heslo souhlasi s jeho uctem
     ''' (UZIVATELE_Ucty.Heslo).
     ''' </summary>

@@ -7,5 +7,11 @@ Public Enum AttachDocType
     ''' <summary>Prilohy smernice; nahled (FORM_SMERNICE) i uprava (Smernice) ctou tytez prilohy.</summary>
     Smernice = 41
     FORM_SMERNICE = Smernice
+    ''' <summary>Bez druhu, nebo vice druhu najednou.</summary>
+    NotSet_or_Multiple = -1
+    ''' <summary>Ukol spravce ukolu (PROJECT_Items), mimo projekt.</summary>
+    NeprojektovyUkol = 70
+    ''' <summary>Udalost kalendare (PROJECT_Events).</summary>
+    ProjectUdalost = 71
 End Enum
 End Namespace

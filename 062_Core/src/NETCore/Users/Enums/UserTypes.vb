@@ -5,5 +5,9 @@ Namespace NETCore.Users.Enums
 Public Enum UserTypes
     ''' <summary>Zamestnanci (UZIVATELE.Je_Zamestnanec).</summary>
     Employee = 2
+    ''' <summary>Pracovnici: zamestnanci.</summary>
+    Pracovnik = Employee
+    ''' <summary>Vsechny osoby.</summary>
+    All = 0
 End Enum
 End Namespace
