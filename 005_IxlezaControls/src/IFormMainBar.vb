@@ -848,7 +848,7 @@ Public Class IFormMainBar
     ''' <summary>
     ''' SortedList orders by key, so the OR chain follows key order, not the order of the Add calls.
     ''' </summary>
-    Private SearchColumnsText As SortedList(Of String, SearchColumn)
+    Private SearchColumnsText As New SortedList(Of String, SearchColumn)
     Private SearchColumnsDate As SortedList(Of String, SearchColumn)
     Private Class SearchColumn
         Public Property Key As String = ""

@@ -91,6 +91,7 @@ Public Class ctlTaskTeam
                     ") SELECT" & vbTab & vbTab & vbTab & iIDTaskItem & ", " & _
                     vbTab & vbTab & vbTab & vbTab & row.Cells("ID").Value & ", " & _
                     vbTab & vbTab & vbTab & vbTab & Database.cSQLDat(row.Cells("Started").Value) & ", " & _
+                    vbTab & vbTab & vbTab & vbTab & Database.cSQLDat(row.Cells("Finished").Value) & ", " & _
                     vbTab & vbTab & vbTab & vbTab & "'" & Database.CorrectSQLString(Trim(row.Cells("Description").Value & ""), 250) & "', " & _
                     vbTab & vbTab & vbTab & vbTab & Database.cSQLnum(row.Cells("PlanedHours").Value) & " " & _
                     vbTab & vbTab & vbTab & vbTab & _

@@ -1,14 +1,15 @@
 ''' <summary>
-''' Prikaz SQL s kratsim casovym limitem, jak ho casti volaji (Core.IxlezaSQLCommand); je to
-''' Core.Shared.IxlezaSQLCommand z 038.
+''' Prikaz SQL s kratsim casovym limitem, jak ho casti volaji (Core.IxlezaSQLCommand): je to
+''' Core.Shared.IxlezaSQLCommand z 038, ktery bez zadaneho spojeni bere spojeni databaze
+''' (NETCore.Database.Connection); casti ho tak rovnou spousti.
 ''' </summary>
 Public Class IxlezaSQLCommand
     Inherits Global.Core.Shared.IxlezaSQLCommand
     Public Sub New()
-        MyBase.New()
+        MyBase.New("", NETCore.Database.Connection)
     End Sub
     Public Sub New(cmdText As String)
-        MyBase.New(cmdText)
+        MyBase.New(cmdText, NETCore.Database.Connection)
     End Sub
     Public Sub New(cmdText As String, connection As SqlConnection)
         MyBase.New(cmdText, connection)

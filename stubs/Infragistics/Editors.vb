@@ -224,6 +224,11 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' <summary>Date editor on a DateTimePicker; Value is Nothing while no date is set.</summary>
     Public Class UltraDateTimeEditor
         Inherits DateTimePicker
+        Implements System.ComponentModel.ISupportInitialize
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
         Public Property BackColorInternal As Color
             Get

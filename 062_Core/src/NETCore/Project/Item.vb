@@ -13,14 +13,15 @@ Public Class Item
 
     ''' <summary>
     ''' Zalozi ukol partnera IDPartner, ktery vytvoril a dozoruje uzivatel IDUser, s planovanym
-    ''' zacatkem a koncem ted; vraci jeho ID (-1 pri chybe). ChangedDate 1900 znamena "nezmeneno".
+    ''' zacatkem a koncem ted a s platbou v domaci mene; vraci jeho ID (-1 pri chybe). ChangedDate
+    ''' 1900 znamena "nezmeneno".
     ''' </summary>
     Public Shared Function Create(ByVal IDPartner As Integer, ByVal IDUser As Integer, Optional ByVal IDProject As Integer = -1, Optional ByVal IDGroup As Integer = -1,
                                   Optional ByVal Priority As Integer = 0, Optional ByVal TaskName As String = "", Optional ByVal Description As String = "",
                                   Optional ByVal ViewInEvents As Integer = 1, Optional ByVal IDCRMItem As Integer = -1) As Integer
         Dim cm As New SqlCommand("INSERT INTO PROJECT_Items (IDPartner, IDUserCreated, IDUserAssigned, IDSupervisor, IDProject, IDGroup, IDType, IDCountry, Priority, TaskName, Description, " &
-                                 "ViewInEvents, IDCRMItem, CreatedDate, ChangedDate, PlanedDate_Start, PlanedDate_Finish, Recurrence, TaskStarted, TaskFinished, TaskCancelled, TaskRejected) " &
-                                 "VALUES (@IDPartner, @IDUser, @IDUser, @IDUser, @IDProject, @IDGroup, -1, -1, @Priority, @TaskName, @Description, @ViewInEvents, @IDCRMItem, " &
+                                 "ViewInEvents, IDCRMItem, ChargeIDCurrency, ChargeTotal, CreatedDate, ChangedDate, PlanedDate_Start, PlanedDate_Finish, Recurrence, TaskStarted, TaskFinished, TaskCancelled, TaskRejected) " &
+                                 "VALUES (@IDPartner, @IDUser, @IDUser, @IDUser, @IDProject, @IDGroup, -1, -1, @Priority, @TaskName, @Description, @ViewInEvents, @IDCRMItem, @IDMena, 0, " &
                                  "GetDate(), '19000101', GetDate(), GetDate(), 0, 0, 0, 0, 0); SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@IDPartner", IDPartner)
@@ -32,6 +33,7 @@ Public Class Item
             cm.Parameters.AddWithValue("@Description", Description)
             cm.Parameters.AddWithValue("@ViewInEvents", ViewInEvents)
             cm.Parameters.AddWithValue("@IDCRMItem", IDCRMItem)
+            cm.Parameters.AddWithValue("@IDMena", WorldRegions.Currency.Currency.ID)
             Return CInt(cm.ExecuteScalar)
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())

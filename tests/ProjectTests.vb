@@ -1,0 +1,169 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinSchedule
+Imports Ixleza._7.Project
+
+''' <summary>
+''' Menu keys UKOLY_SEZNAM / MAIN_SCHEDULER (frmTasksList) and UKOLY_KALENDAR / MAIN_CALENDAR
+''' (frmCalendar) through 054's own screens on the SQL Server stand-in: a task added with 'Nový'
+''' and its editor is listed; an event added in the calendar is shown in its views.
+''' </summary>
+<Collection("Start")>
+Public Class ProjectTests
+    Implements IDisposable
+
+    Private Const Admin As Integer = 1
+    Private ReadOnly Host As New Ixleza.Controls.IMDIForm
+    Private ReadOnly Partner As Integer
+    Private ReadOnly Watch As New Timer With {.Interval = 300}
+    Private ReadOnly Shown As New List(Of String)
+
+    ''' <summary>The partner list (046's, handed in by MapClasses): here it picks the test's partner.</summary>
+    Private Class PickPartner
+        Inherits Core.NETCore.Partneri.IxlezaInterface_Partner
+        Private ReadOnly ID As Integer
+        Public Sub New(ID As Integer)
+            Me.ID = ID
+        End Sub
+        Public Overrides Function Add(SourceListHandle As String) As Integer
+            Return -1
+        End Function
+        Public Overrides Function Open(ID As Integer, SourceListHandle As String) As Boolean
+            Return False
+        End Function
+        Public Overrides Function List() As Integer
+            Return ID
+        End Function
+        Public Overrides Sub ShowSetting_Supplier(IDSupplier As Integer)
+        End Sub
+    End Class
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(Admin, Admin, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (N'Úkoly Test s.r.o.'); SELECT SCOPE_IDENTITY()"))
+        Core.NETCore.Partneri.Partner.SetNew(New PickPartner(Partner))
+        ' The main window (MainFormV9) is the MDI parent the parts open their screens and dialogs from.
+        Ixleza.Controls.UI.MDIForm = Host
+        Host.Show()
+        ' An error the screens show in a message box is noted and the box closed, so no test waits on it.
+        AddHandler Watch.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).ToList
+                                       Shown.Add(String.Join(" ", f.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))))
+                                       f.Close()
+                                   Next
+                               End Sub
+        Watch.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Watch.Dispose()
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot Host).ToList
+            f.Dispose()
+        Next
+        Host.Dispose()
+        Value("DELETE FROM PROJECT_Items_Team WHERE IDTaskItem IN (SELECT ID FROM PROJECT_Items WHERE IDPartner=@ID); DELETE FROM PROJECT_Items_Recipient WHERE IDItem IN (SELECT ID FROM PROJECT_Items WHERE IDPartner=@ID); DELETE FROM PROJECT_Items WHERE IDPartner=@ID; DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+        Value("DELETE FROM PROJECT_Events WHERE IDUserAssigned=@ID", Admin)
+    End Sub
+
+    ''' <summary>Opens the screen as MainFormV9's RunModuleInternal does (ChildManager.ShowFormInMDI).</summary>
+    Private Function Open(Of T As {Ixleza.Controls.IForm, New})() As T
+        Dim F As New T
+        Host.ChildManager.ShowFormInMDI(F)
+        Application.DoEvents()
+        Return F
+    End Function
+
+    Private Shared Function OpenDialog(Of T As Form)() As T
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of T).Last
+    End Function
+
+    ''' <summary>Clicks an IFormButton (a drawn control, which answers the mouse click) as the mouse does.</summary>
+    Private Shared Sub Click(c As Control)
+        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Subjects(L As ctlTaskList) As String()
+        Return Find(Of Core.IxleZaGrid)(L, "IxleZaGrid1").Rows.Select(Function(r) CStr(r.Cells("TaskSubject").Value)).ToArray
+    End Function
+
+    <Fact>
+    Public Sub TasksList_ANewTaskIsSavedAndListed()
+        Using F = Open(Of frmTasksList)()
+            Click(Find(Of Control)(F, "btnAdd"))
+            Dim Editor = OpenDialog(Of AddItem)()
+            Find(Of Infragistics.Win.UltraWinEditors.UltraTextEditor)(Editor, "txtNazev").Text = "Zavolat zákazníkovi"
+            Assert.True(Find(Of Control)(Editor, "btnOK").Enabled)
+            Click(Find(Of Control)(Editor, "btnOK"))
+            Assert.True(Editor.IsDisposed)
+            ' The saved task asks whom to tell (frmConfirmEmailInfo); nobody here.
+            OpenDialog(Of frmConfirmEmailInfo)().Close()
+
+            Assert.Equal("Zavolat zákazníkovi", Value("SELECT TaskName FROM PROJECT_Items WHERE IDPartner=@ID", Partner))
+            ' The creator supervises it: the 'Sledované' list shows it.
+            Assert.Contains("Zavolat zákazníkovi", Subjects(Find(Of ctlTaskList)(F, "CtlTaskList2")))
+            Assert.Empty(Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Calendar_ANewEventIsSavedAndShown()
+        Using F = Open(Of frmCalendar)()
+            Dim Days = Find(Of UltraDayView)(F, "ViewDays")
+            ' A double-click on an empty part of the day view asks for a new event on the active day.
+            Days.OpenNew()
+            Dim Dlg = OpenDialog(Of frmAddEvent)()
+            Find(Of Infragistics.Win.UltraWinEditors.UltraTextEditor)(Dlg, "txtNazev").Text = "Porada"
+            Assert.True(Find(Of Control)(Dlg, "btnOK").Enabled)
+            Find(Of Infragistics.Win.Misc.UltraButton)(Dlg, "btnOK").PerformClick()
+            Application.DoEvents()
+
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM PROJECT_Events WHERE EventName=N'Porada' AND IDUserAssigned=@ID", Admin)))
+            Dim Ev = Days.VisibleAppointments.Single(Function(a) a.Subject = "Porada")
+            Assert.Equal(Date.Today.AddHours(1), Ev.StartDateTime)
+            Assert.Equal(Date.Today.AddHours(1).AddMinutes(30), Ev.EndDateTime)
+            Assert.Empty(Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Calendar_ACancelledNewEventLeavesNoRow()
+        Using F = Open(Of frmCalendar)()
+            Dim Before = CInt(Value("SELECT count(*) FROM PROJECT_Events"))
+            Find(Of UltraDayView)(F, "ViewDays").OpenNew()
+            ' The dialog's event row exists while it is open (Database.NewID).
+            Dim Dlg = OpenDialog(Of frmAddEvent)()
+            Assert.Equal(Before + 1, CInt(Value("SELECT count(*) FROM PROJECT_Events")))
+            Find(Of Infragistics.Win.Misc.UltraButton)(Dlg, "btnCancel").PerformClick()
+            Application.DoEvents()
+            Assert.Equal(Before, CInt(Value("SELECT count(*) FROM PROJECT_Events")))
+            Assert.Empty(Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Calendar_ATaskShownAsAllDayIsOnlyHiddenWhenRemoved()
+        ' An open task of the user's team, meant for the calendar, planned for tomorrow.
+        Dim Task = CInt(Value("INSERT INTO PROJECT_Items (IDPartner, TaskName, ViewInEvents, PlanedDate_Start, TaskFinished) VALUES (@ID, N'Revize kotle', 1, dateadd(day, 1, getdate()), 0); SELECT SCOPE_IDENTITY()", Partner))
+        Value("INSERT INTO PROJECT_Items_Team (IDTaskItem, IDUser) VALUES (@ID, 1)", Task)
+        Using F = Open(Of frmCalendar)()
+            ' The 'Den' tab, moved on to tomorrow.
+            Dim Tabs = Find(Of Ixleza.Controls.ITab)(F, "ITab2")
+            Tabs.SelectedTab = Tabs.Tabs("DayView")
+            Dim Days = Find(Of UltraDayView)(F, "ViewDays")
+            Days.CalendarInfo.ActivateDay(Date.Today.AddDays(1))
+            Dim Item = Days.VisibleAppointments.Single(Function(a) a.Subject = "Revize kotle")
+            Assert.True(Item.AllDayEvent)
+            Assert.Equal(Task & "_2", CStr(Item.DataKey))
+            ' Delete on the item: a task is taken off the calendar, not deleted.
+            Dim List = Days.Controls.OfType(Of ListView).Single
+            List.Items(Days.VisibleAppointments.IndexOf(Item)).Selected = True
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(List, {New KeyEventArgs(Keys.Delete)})
+            Application.DoEvents()
+            Assert.Equal(0, CInt(Value("SELECT ViewInEvents FROM PROJECT_Items WHERE ID=@ID", Task)))
+            Assert.DoesNotContain(Days.VisibleAppointments, Function(a) a.Subject = "Revize kotle")
+            Assert.Empty(Shown)
+        End Using
+    End Sub
+End Class
