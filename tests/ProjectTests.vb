@@ -166,4 +166,28 @@ Public Class ProjectTests
             Assert.Empty(Shown)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TaskListEmbedded_ListsTheCRMItemsOpenTasksAndTheFinishedUnderArchive()
+        ' A CRM session of the partner with an open and a finished task (046's Karta_CRM hosts this list).
+        Dim Session = CInt(Value("INSERT INTO SYSTEM_Kontakty_CRM_Session (IDKontakt, Datum) VALUES (@ID, getdate()); SELECT SCOPE_IDENTITY()", Partner))
+        Try
+            Value("INSERT INTO PROJECT_Items (IDPartner, IDCRMItem, IDProject, TaskName, TaskFinished) VALUES (@ID, " & Session & ", -1, N'Nabídka', 0), (@ID, " & Session & ", -1, N'Prezentace', 1)", Partner)
+            Using F As New Form
+                Dim L As New ctlTaskListEmbedded With {.Dock = DockStyle.Fill}
+                F.Controls.Add(L)
+                F.Show()
+                L.LoadFormByCRMItem(Session)
+                Dim Grid = Find(Of Core.IxleZaGrid)(L, "IxleZaGrid1")
+                Assert.Equal({"Nabídka"}, Grid.Rows.Select(Function(r) CStr(r.Cells("TaskSubject").Value)).ToArray)
+                Dim Archive = L.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control).Concat({c})).OfType(Of ToolStrip).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = "Archív")
+                Archive.PerformClick()
+                Application.DoEvents()
+                Assert.Equal({"Nabídka", "Prezentace"}, Grid.Rows.Select(Function(r) CStr(r.Cells("TaskSubject").Value)).OrderBy(Function(x) x).ToArray)
+                Assert.Empty(Shown)
+            End Using
+        Finally
+            Value("DELETE FROM SYSTEM_Kontakty_CRM_Session WHERE ID=@ID", Session)
+        End Try
+    End Sub
 End Class
