@@ -185,7 +185,8 @@ CREATE TABLE POZNAMKY (
     ID_Typ int NULL,
     ID_Uzivatel int NULL,
     Datum datetime NULL,
-    Text nvarchar(max) NULL
+    Poznamka nvarchar(max) NULL,
+    WaitForPartner int NULL
 )
 GO
 
@@ -201,6 +202,10 @@ CREATE TABLE SYSTEM_Kontakty_Osoby (
     NPSendEmail int NULL,
     ID_Jazyk int NULL
 )
+GO
+
+-- A file's extension, size and date (the task preview lists a task's files).
+ALTER TABLE FILES ADD F_Pripona nvarchar(20) NULL, F_Velikost int NULL, Datum_Insert datetime NULL;
 GO
 
 ALTER TABLE UZIVATELE ADD IDLanguage int NULL;

@@ -53,10 +53,13 @@ Public Class ProjectTests
                                    Next
                                End Sub
         Watch.Start()
+        ' Errors the screens hand to the error handler show in its box too, and so are noted.
+        Core.[Shared].ErrorHandler.IsUiEnabled = True
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Watch.Dispose()
+        Core.[Shared].ErrorHandler.IsUiEnabled = False
         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot Host).ToList
             f.Dispose()
         Next
@@ -189,5 +192,28 @@ Public Class ProjectTests
         Finally
             Value("DELETE FROM SYSTEM_Kontakty_CRM_Session WHERE ID=@ID", Session)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub TasksList_TheSupervisorClosesATaskFromItsPreview()
+        Value("INSERT INTO PROJECT_Items (IDPartner, IDProject, IDSupervisor, TaskName, TaskFinished) VALUES (@ID, -1, 1, N'Objednat díly', 0)", Partner)
+        Using F = Open(Of frmTasksList)()
+            Dim Tabs = Find(Of Ixleza.Controls.ITab)(F, "tbItems")
+            Tabs.SelectedTab = Tabs.Tabs("Watching")
+            Dim L = Find(Of ctlTaskList)(F, "CtlTaskList2")
+            Find(Of Core.IxleZaGrid)(L, "IxleZaGrid1").Rows.Single(Function(r) CStr(r.Cells("TaskSubject").Value) = "Objednat díly").Selected = True
+            Application.DoEvents()
+            Dim Preview = Find(Of ctlTaskPreview)(F, "CtlTaskPreview1")
+            Assert.Equal("Objednat díly", Find(Of Control)(Preview, "lblSubject").Text)
+            ' The task's supervisor gets the task management box: 'Uzavřít úkol'.
+            Dim Box = Find(Of ctlTaskPreviewMyInfoSupervisor)(Preview, "CtlTaskPreviewMyInfoSupervisor1")
+            Assert.True(Box.Visible)
+            Box.Controls.OfType(Of Button).Single(Function(b) b.Text = "Uzavřít úkol").PerformClick()
+            Application.DoEvents()
+            Assert.Equal(1, CInt(Value("SELECT TaskFinished FROM PROJECT_Items WHERE IDPartner=@ID", Partner)))
+            ' A closed task leaves the list of open ones.
+            Assert.DoesNotContain("Objednat díly", Subjects(L))
+            Assert.Empty(Shown)
+        End Using
     End Sub
 End Class

@@ -717,10 +717,16 @@ Public Class IxleZaGrid
         If Not Table.Columns.Contains(iLastKeyColumn) Then Exit Sub
         Try
             Dim Fresh As New DataTable
-            Dim Adapter As SqlDataAdapter = NewAdapter("SELECT * FROM (" & iLastQuery & ") DTBLROW WHERE [" & iLastKeyColumn & "] = @ID")
-            Adapter.SelectCommand.Parameters.AddWithValue("@ID", ID)
+            ' Dotaz, ktery je jedinym SELECT, se omezi na radek; davku prikazu (DECLARE ... SELECT)
+            ' nelze vnorit, ta se nacte cela a ponecha se jen radek s ID.
+            Dim Vnorit As Boolean = iLastQuery.TrimStart.StartsWith("SELECT", StringComparison.OrdinalIgnoreCase)
+            Dim Adapter As SqlDataAdapter = NewAdapter(If(Vnorit, "SELECT * FROM (" & iLastQuery & ") DTBLROW WHERE [" & iLastKeyColumn & "] = @ID", iLastQuery))
+            If Vnorit Then Adapter.SelectCommand.Parameters.AddWithValue("@ID", ID)
             Adapter.Fill(Fresh)
             Core.NETCore.Database.Close(Adapter)
+            For Each r As DataRow In Fresh.Select()
+                If Val(r(iLastKeyColumn) & "") <> ID Then Fresh.Rows.Remove(r)
+            Next
             Dim Existing As DataRow = Nothing
             For Each r As DataRow In Table.Rows
                 If r.RowState <> DataRowState.Deleted AndAlso Val(r(iLastKeyColumn) & "") = ID Then Existing = r : Exit For

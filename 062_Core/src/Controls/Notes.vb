@@ -39,7 +39,7 @@ Public Class Notes
         iID = ID
         Me.Typ = Typ
         lstNotes.Items.Clear()
-        Dim cm As New SqlCommand("SELECT POZNAMKY.Datum, v_UZIVATELE_Jmeno.Uzivatel, POZNAMKY.Text FROM POZNAMKY LEFT JOIN v_UZIVATELE_Jmeno ON v_UZIVATELE_Jmeno.ID=POZNAMKY.ID_Uzivatel WHERE ID_Doklad=@ID AND ID_Typ=@Typ ORDER BY POZNAMKY.Datum, POZNAMKY.ID", NETCore.Database.Connection)
+        Dim cm As New SqlCommand("SELECT POZNAMKY.Datum, v_UZIVATELE_Jmeno.Uzivatel, POZNAMKY.Poznamka FROM POZNAMKY LEFT JOIN v_UZIVATELE_Jmeno ON v_UZIVATELE_Jmeno.ID=POZNAMKY.ID_Uzivatel WHERE ID_Doklad=@ID AND ID_Typ=@Typ ORDER BY POZNAMKY.Datum, POZNAMKY.ID", NETCore.Database.Connection)
         Dim rd As SqlDataReader = Nothing
         Try
             cm.Parameters.AddWithValue("@ID", ID)
@@ -48,7 +48,7 @@ Public Class Notes
             While rd.Read
                 Dim it As New ListViewItem(Format(rd("Datum"), "dd.MM.yyyy HH:mm"))
                 it.SubItems.Add(rd("Uzivatel") & "")
-                it.SubItems.Add(rd("Text") & "")
+                it.SubItems.Add(rd("Poznamka") & "")
                 lstNotes.Items.Add(it)
             End While
         Catch ex As Exception
@@ -60,7 +60,7 @@ Public Class Notes
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs)
         If Trim(txtNote.Text) = "" Then Exit Sub
-        Dim cm As New SqlCommand("INSERT INTO POZNAMKY (ID_Doklad, ID_Typ, ID_Uzivatel, Datum, Text) VALUES (@ID, @Typ, @IDUser, GetDate(), @Text)", NETCore.Database.Connection)
+        Dim cm As New SqlCommand("INSERT INTO POZNAMKY (ID_Doklad, ID_Typ, ID_Uzivatel, Datum, Poznamka) VALUES (@ID, @Typ, @IDUser, GetDate(), @Text)", NETCore.Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", iID)
             cm.Parameters.AddWithValue("@Typ", CInt(Typ))

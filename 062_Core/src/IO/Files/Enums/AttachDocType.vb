@@ -10,7 +10,7 @@ Public Enum AttachDocType
     ''' <summary>Bez druhu, nebo vice druhu najednou.</summary>
     NotSet_or_Multiple = -1
     ''' <summary>Ukol spravce ukolu (PROJECT_Items), mimo projekt.</summary>
-    NeprojektovyUkol = 70
+    NeprojektovyUkol = 2002
     ''' <summary>Udalost kalendare (PROJECT_Events).</summary>
     ProjectUdalost = 71
 End Enum
