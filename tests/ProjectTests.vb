@@ -17,6 +17,8 @@ Public Class ProjectTests
     Private ReadOnly Partner As Integer
     Private ReadOnly Watch As New Timer With {.Interval = 300}
     Private ReadOnly Shown As New List(Of String)
+    Private ReadOnly Partners As Core.NETCore.Partneri.IxlezaInterface_Partner = Core.NETCore.Partneri.Partner.GetNew
+    Private ReadOnly MainWindow As Ixleza.Controls.IMDIForm = Ixleza.Controls.UI.MDIForm
 
     ''' <summary>The partner list (046's, handed in by MapClasses): here it picks the test's partner.</summary>
     Private Class PickPartner
@@ -64,6 +66,8 @@ Public Class ProjectTests
             f.Dispose()
         Next
         Host.Dispose()
+        Ixleza.Controls.UI.MDIForm = MainWindow
+        Core.NETCore.Partneri.Partner.SetNew(Partners)
         Value("DELETE FROM PROJECT_Items_Team WHERE IDTaskItem IN (SELECT ID FROM PROJECT_Items WHERE IDPartner=@ID); DELETE FROM PROJECT_Items_Recipient WHERE IDItem IN (SELECT ID FROM PROJECT_Items WHERE IDPartner=@ID); DELETE FROM PROJECT_Items WHERE IDPartner=@ID; DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
         Value("DELETE FROM PROJECT_Events WHERE IDUserAssigned=@ID", Admin)
     End Sub

@@ -225,6 +225,7 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Class UltraDateTimeEditor
         Inherits DateTimePicker
         Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit

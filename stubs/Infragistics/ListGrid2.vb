@@ -38,36 +38,13 @@ Namespace Infragistics.Win.UltraWinListView
     Public Enum Sorting
         None = 0 : Ascending : Descending
     End Enum
-    ''' <summary>The groups of a list view, by key: the list view's own ListViewGroups.</summary>
-    Public Class UltraListViewGroupsCollection
-        Implements IEnumerable
-        Private ReadOnly _base As ListViewGroupCollection
-        Friend Sub New(b As ListViewGroupCollection)
-            _base = b
-        End Sub
-        Default Public ReadOnly Property Item(key As String) As ListViewGroup
-            Get
-                Return _base(key)
-            End Get
-        End Property
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _base.Count
-            End Get
-        End Property
-        Public Function Add(key As String, text As String) As ListViewGroup
-            Return _base(_base.Add(New ListViewGroup(key, text)))
+    Public Module GroupsCollectionExtensions
+        ''' <summary>True when the list has a group with this key.</summary>
+        <System.Runtime.CompilerServices.Extension>
+        Public Function Exists(groups As GroupsCollection, key As String) As Boolean
+            Return groups(key) IsNot Nothing
         End Function
-        Public Function Exists(key As String) As Boolean
-            Return _base(key) IsNot Nothing
-        End Function
-        Public Sub Clear()
-            _base.Clear()
-        End Sub
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _base.GetEnumerator
-        End Function
-    End Class
+    End Module
 End Namespace
 
 Namespace Infragistics.Win

@@ -804,11 +804,6 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property UseOsThemes As DefaultableBoolean
         Public Property TextRenderingMode As TextRenderingMode
         Public Property DrawFilter As IUIElementDrawFilter
-        Public Shadows ReadOnly Property Groups As UltraListViewGroupsCollection
-            Get
-                Return New UltraListViewGroupsCollection(MyBase.Groups)
-            End Get
-        End Property
         Private _updating As Integer
         ''' <summary>True between BeginUpdate and EndUpdate.</summary>
         Public ReadOnly Property IsUpdating As Boolean

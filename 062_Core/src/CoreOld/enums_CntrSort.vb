@@ -1,12 +1,21 @@
 Partial Public Class CoreOld
-    ''' <summary>Podle ceho se radi polozky ciselniku v seznamu (None: podle poradi v ciselniku).</summary>
+    ''' <summary>
+    ''' Razeni polozek ciselniku pri plneni seznamu (Ciselnik.FillList): bez razeni, nebo podle
+    ''' zobrazeneho sloupce.
+    ''' </summary>
     Public Enum enums_CntrSortType
-        None = 0
-        Text = 1
+        stNone = -1
+        stText = 1
+        ' Jmena, ktera casti pouzivaji pro tytez hodnoty.
+        None = stNone
+        Text = stText
     End Enum
+
     ''' <summary>Smer razeni polozek ciselniku.</summary>
     Public Enum enums_CntrSortOrder
-        Ascending = 1
-        Descending = 2
+        soAscending = 1
+        soDescending = 2
+        Ascending = soAscending
+        Descending = soDescending
     End Enum
 End Class

@@ -1,35 +1,39 @@
 Namespace NETCore.Ciselniky
 ''' <summary>
-''' Polozky ciselniku (a_Ciselnik podle CiselnikID) pro rozbalovaci seznamy; GetItem drzi
-''' Core.Shared.Ciselniky.Ciselnik (038).
+''' Polozky ciselniku (a_Ciselnik) pro seznamy ve formularich. GetItem drzi
+''' Core.Shared.Ciselniky.Ciselnik (038); tato trida ji dedi.
 ''' </summary>
 Public Class Ciselnik
-    Inherits Global.Core.Shared.Ciselniky.Ciselnik
+    Inherits Core.[Shared].Ciselniky.Ciselnik
+
+    ''' <summary>Sloupce polozky ciselniku (Val_1 nazev, Val_2 zkratka).</summary>
+    Public Enum Upper
+        Nazev = 1
+        Zkratka = 2
+    End Enum
 
     ''' <summary>
-    ''' Naplni seznam polozkami ciselniku IDCiselnik: hodnota je ID polozky, text sloupec Val_Sloupec.
-    ''' S PrazdnaPolozka je prvni polozka -1 s textem TextPrazdne. Vybere polozku Selected.
-    ''' Razeni: None podle SortIndex a ID, Text podle textu; Descending obraci poradi.
+    ''' Naplni seznam polozkami ciselniku CiselnikID (text ze sloupce Val_Sloupec, hodnota ID) a
+    ''' vybere SelectedID. S AddEmpty je prvni polozka EmptyText s hodnotou -1.
     ''' </summary>
-    Public Shared Sub FillList(ByVal IDCiselnik As Integer, ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Sloupec As Integer, ByVal Selected As Integer, ByVal PrazdnaPolozka As Boolean,
-                               Optional ByVal TextPrazdne As String = " ", Optional ByVal SortType As CoreOld.enums_CntrSortType = CoreOld.enums_CntrSortType.None,
-                               Optional ByVal SortOrder As CoreOld.enums_CntrSortOrder = CoreOld.enums_CntrSortOrder.Ascending)
-        Cbo.Items.Clear()
-        If PrazdnaPolozka Then Cbo.Items.Add(-1, TextPrazdne)
-        Dim Smer As String = If(SortOrder = CoreOld.enums_CntrSortOrder.Descending, " DESC", "")
-        Dim Sloupce As String = If(SortType = CoreOld.enums_CntrSortType.Text, "Val_" & CInt(Sloupec) & Smer, "isnull(SortIndex,0)" & Smer & ", ID" & Smer)
-        Dim cm As New SqlCommand("SELECT ID, Val_" & CInt(Sloupec) & " as Hodnota FROM a_Ciselnik WHERE CiselnikID=@IDCiselnik ORDER BY " & Sloupce, Database.Connection)
-        Dim rd As SqlDataReader = Nothing
+    Public Shared Sub FillList(ByVal CiselnikID As Integer, ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Sloupec As Integer, ByVal SelectedID As Integer, ByVal AddEmpty As Boolean, ByVal EmptyText As String, ByVal SortType As CoreOld.enums_CntrSortType, ByVal SortOrder As CoreOld.enums_CntrSortOrder)
+        Dim Poradi As String = "SortIndex, ID"
+        If SortType <> CoreOld.enums_CntrSortType.stNone Then Poradi = "Val_" & Sloupec & If(SortOrder = CoreOld.enums_CntrSortOrder.soDescending, " DESC", "")
+        Dim cm As New SqlCommand("SELECT ID, Val_" & Sloupec & " AS Text FROM a_Ciselnik WHERE CiselnikID=@ID ORDER BY " & Poradi, Database.Connection)
         Try
-            cm.Parameters.AddWithValue("@IDCiselnik", IDCiselnik)
-            rd = cm.ExecuteReader
-            While rd.Read
-                Cbo.Items.Add(CInt(rd("ID")), Trim(rd("Hodnota") & ""))
-            End While
+            cm.Parameters.AddWithValue("@ID", CiselnikID)
+            Dim Polozky As New List(Of KeyValuePair(Of Integer, String))
+            If AddEmpty Then Polozky.Add(New KeyValuePair(Of Integer, String)(-1, EmptyText))
+            Using rd As SqlDataReader = cm.ExecuteReader
+                While rd.Read
+                    Polozky.Add(New KeyValuePair(Of Integer, String)(CInt(rd("ID")), Trim(rd("Text") & "")))
+                End While
+            End Using
+            UI.FillCombo(Cbo, Polozky, SelectedID)
         Finally
-            Database.Close(rd, cm)
+            Database.Close(cm)
         End Try
-        Cbo.Value = Selected
     End Sub
+
 End Class
 End Namespace

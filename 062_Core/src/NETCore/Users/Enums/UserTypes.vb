@@ -3,11 +3,11 @@ Namespace NETCore.Users.Enums
 ''' Druh osob v seznamu Users.UI.GetList.
 ''' </summary>
 Public Enum UserTypes
+    ''' <summary>Vsichni uzivatele i zamestnanci.</summary>
+    All = 0
     ''' <summary>Zamestnanci (UZIVATELE.Je_Zamestnanec).</summary>
     Employee = 2
     ''' <summary>Pracovnici: zamestnanci.</summary>
     Pracovnik = Employee
-    ''' <summary>Vsechny osoby.</summary>
-    All = 0
 End Enum
 End Namespace

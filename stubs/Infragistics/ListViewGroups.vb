@@ -1,0 +1,99 @@
+' Stand-in for Infragistics list view groups, column editors and tree overrides, as 049's screens
+' set them: a group is shown as a Windows Forms ListViewGroup of the list.
+Imports System.Windows.Forms
+
+Namespace Infragistics.Win.UltraWinListView
+
+    Public Class UltraListViewGroup
+        Friend ReadOnly Shown As ListViewGroup
+        Public ReadOnly Property Appearance As New Appearance
+        Friend Sub New(key As String, text As String)
+            Shown = New ListViewGroup(key, text) With {.Name = key}
+        End Sub
+        Public ReadOnly Property Key As String
+            Get
+                Return Shown.Name
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>The list's groups by key; each is also a group of the underlying ListView.</summary>
+    Public Class GroupsCollection
+        Inherits List(Of UltraListViewGroup)
+        Private ReadOnly Owner As ListView
+        Friend Sub New(owner As ListView)
+            Me.Owner = owner
+        End Sub
+        Public Overloads Function Add(key As String, text As String) As UltraListViewGroup
+            Dim g As New UltraListViewGroup(key, text)
+            MyBase.Add(g)
+            Owner.Groups.Add(g.Shown)
+            Owner.ShowGroups = True
+            Return g
+        End Function
+        Default Public Overloads ReadOnly Property Item(key As String) As UltraListViewGroup
+            Get
+                Return Find(Function(g) g.Key = key)
+            End Get
+        End Property
+        Public Overloads Sub Clear()
+            MyBase.Clear()
+            Owner.Groups.Clear()
+        End Sub
+    End Class
+
+    Partial Public Class UltraListView
+        Private _groups As GroupsCollection
+        Public Shadows ReadOnly Property Groups As GroupsCollection
+            Get
+                If _groups Is Nothing Then _groups = New GroupsCollection(Me)
+                Return _groups
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class UltraListViewItem
+        Private _group As UltraListViewGroup
+        Public Sub New(value As Object, subItems As Object(), appearance As Object)
+            Me.New(value, subItems)
+        End Sub
+        Public Shadows Property Group As UltraListViewGroup
+            Get
+                Return _group
+            End Get
+            Set(value As UltraListViewGroup)
+                _group = value
+                MyBase.Group = If(value Is Nothing, Nothing, value.Shown)
+            End Set
+        End Property
+    End Class
+
+    Partial Public Class UltraListViewColumnBase
+        ''' <summary>The control that edits the column's cells; values are shown as text here.</summary>
+        Public Property EditorControl As Control
+        Public Property VisibleInDetailsView As DefaultableBoolean
+        Public Property VisibleInTilesView As DefaultableBoolean
+        Public Property VisibleInToolTip As DefaultableBoolean
+    End Class
+
+    Partial Public Class UltraListViewSubItem
+        Public Sub New()
+        End Sub
+        Public Sub New(value As Object, appearance As Object)
+            Me.Value = value
+        End Sub
+    End Class
+
+    Partial Public Class ViewSettingsDetails
+        Public Property ColumnHeaderAppearance As New Appearance
+        Public Property ColumnHeaderBorderStyle As UIElementBorderStyle
+    End Class
+
+End Namespace
+
+Namespace Infragistics.Win.UltraWinTree
+    Public Class Override
+        Inherits NodeOverride
+        Public Property HotTrackingNodeAppearance As New Appearance
+    End Class
+End Namespace
