@@ -848,7 +848,7 @@ Public Class IFormMainBar
     ''' <summary>
     ''' SortedList orders by key, so the OR chain follows key order, not the order of the Add calls.
     ''' </summary>
-    Private SearchColumnsText As SortedList(Of String, SearchColumn)
+    Private SearchColumnsText As New SortedList(Of String, SearchColumn)
     Private SearchColumnsDate As SortedList(Of String, SearchColumn)
     Private Class SearchColumn
         Public Property Key As String = ""
@@ -877,6 +877,11 @@ Public Class IFormMainBar
         LastCompleteYear = 14
         CurrentMonth = 20
         ThisYear = 21
+        ' Jmena rozsahu z designeru jinych verzi ovladace.
+        Today = LastDay
+        ThisWeek = LastWeek
+        StartMonth = CurrentMonth
+        CurrentYear = ThisYear
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

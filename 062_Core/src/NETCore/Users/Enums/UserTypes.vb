@@ -7,5 +7,7 @@ Public Enum UserTypes
     All = 0
     ''' <summary>Zamestnanci (UZIVATELE.Je_Zamestnanec).</summary>
     Employee = 2
+    ''' <summary>Pracovnici: zamestnanci.</summary>
+    Pracovnik = Employee
 End Enum
 End Namespace
