@@ -553,6 +553,11 @@ Namespace Infragistics.Win.UltraWinEditors
             MyBase.OnDropDownClosed(e)
             RaiseEvent AfterCloseUp(Me, e)
         End Sub
+        ''' <summary>Vyprazdni seznam polozek a hodnotu.</summary>
+        Public Sub Clear()
+            Items.Clear()
+            Value = Nothing
+        End Sub
         Public Sub OnEditorButtonClick(button As EditorButton)
             RaiseEvent EditorButtonClick(Me, New EditorButtonEventArgs(button, Me))
         End Sub

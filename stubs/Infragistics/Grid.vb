@@ -282,7 +282,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property Scrollbars As Scrollbars
         Public Property SplitterBarVerticalAppearance As New Appearance
         Public Property UseFixedHeaders As Boolean
-        Friend ReadOnly Grid As UltraGrid
+        Public ReadOnly Grid As UltraGrid
         Friend Sub New(grid As UltraGrid)
             Me.Grid = grid
             Bands = New BandsCollection(Me)
@@ -900,6 +900,14 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Grid.ActiveRow Is Me
             End Get
         End Property
+        Public Property Activated As Boolean
+            Get
+                Return IsActiveRow
+            End Get
+            Set(value As Boolean)
+                If value Then Grid.ActiveRow = Me
+            End Set
+        End Property
         Public ReadOnly Property ParentRow As UltraGridRow
             Get
                 Return Nothing
@@ -933,7 +941,17 @@ Namespace Infragistics.Win.UltraWinGrid
                 Shown.Selected = value
             End Set
         End Property
+        Private _expanded As Boolean
         Public Property Expanded As Boolean
+            Get
+                Return _expanded
+            End Get
+            Set(value As Boolean)
+                If value = _expanded Then Return
+                _expanded = value
+                Grid.RaiseRowExpansion(Me)
+            End Set
+        End Property
         Public Sub ExpandAll()
             Expanded = True
         End Sub
@@ -1306,6 +1324,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event AfterRowUpdate As EventHandler(Of RowEventArgs)
         Public Event AfterSelectChange As EventHandler(Of AfterSelectChangeEventArgs)
         Public Event AfterSortChange As EventHandler
+        Public Event AfterRowExpanded As EventHandler(Of RowEventArgs)
+        Public Event AfterRowCollapsed As EventHandler(Of RowEventArgs)
         Public Event PropertyChanged As PropertyChangedEventHandler
 
         Private ReadOnly _rowMap As New Dictionary(Of DataGridViewRow, UltraGridRow)
@@ -1342,6 +1362,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property TextRenderingMode As TextRenderingMode
         Public Property StyleSetName As String = ""
         Public Property StyleLibraryName As String = ""
+
+        Friend Sub RaiseRowExpansion(row As UltraGridRow)
+            If row.Expanded Then RaiseEvent AfterRowExpanded(Me, New RowEventArgs(row)) Else RaiseEvent AfterRowCollapsed(Me, New RowEventArgs(row))
+        End Sub
 
         Friend Function RowOf(r As DataGridViewRow) As UltraGridRow
             Dim u As UltraGridRow = Nothing

@@ -39,7 +39,7 @@ Public Class AX_DruhPrace_Seznam
                 ' Column 0 is ID, the first column in the SELECT in Nacist.
                 .Bands(0).Columns(0).Hidden = True
 
-                .Bands(0).Columns("Nazev").Header.Caption = [Core].Translator.LocalizedString(79)
+                .Bands(0).Columns("Nazev").Header.Caption = Translator.LocalizedString(79)
                 .Bands(0).Columns("Nazev").Width = 250
 
                 .Bands(0).Columns("Poradi").Hidden = True

@@ -2,7 +2,7 @@ Imports Ixleza.Controls.UI
 Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win
 Imports System.Data.SqlClient
-Imports Ixleza.Core
+Imports Core
 
 Namespace PracovniVykazy
 ''' <summary>Uživatelský objekt pro zobrazení pracovních výkazů
@@ -38,7 +38,7 @@ Public Class AX_PracovniPomer_Obdobi
         _IDPracovniPomer = ID_PracovniPomer
         _RDOnly = RDOnly
 
-        Fncs.PracovniPomer_FillCombo(_IDZamestnanec, Me.cboPracovniPomery, _IDPracovniPomer)
+        PracovniPomer_FillCombo(_IDZamestnanec, Me.cboPracovniPomery, _IDPracovniPomer)
 
     End Sub
 

@@ -24,7 +24,7 @@ Public Class AX_UkoloveListyDatum
             If Val(dr("Spravce_PV") & "") = 1 Then
                 FillZamestnanci(Me.cboUser, UserID, True)
             Else
-                FillZamestnanciTree(Me.cboUser, UserID, Datum)
+                Fncs.FillZamestnanciTree(Me.cboUser, UserID, Datum)
             End If
         End If
 

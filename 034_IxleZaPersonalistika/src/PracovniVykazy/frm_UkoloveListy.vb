@@ -13,7 +13,7 @@ Public Class frm_UkoloveListy
     Private _issupervisor As Boolean
     Private _userid As Integer
     'Jaký pracovní poměr
-    Private _idpp As Fncs.stctPracovniPomery
+    Private _idpp As stctPracovniPomery
 
     'Jaký Rok
     Private _year As Integer
@@ -53,7 +53,7 @@ Public Class frm_UkoloveListy
         AddHandler AX_UkoloveListyDatum.AX_UserChanged, AddressOf Delegate_UserChanged
 
         'Najdeme poslední pracovní poměr
-        _idpp = Fncs.PracovniPomer_GetLast(_userid)
+        _idpp = PracovniPomer_GetLast(_userid)
 
         Me.AX_UkoloveListy1.Nacist(_dts, _month, _year, _userid, _idpp.ID_PracovniPomer)
 
@@ -84,7 +84,7 @@ Public Class frm_UkoloveListy
         _userid = UserID
         ' Each person has their own latest employment; month and year changes keep the one found
         ' here.
-        _idpp = Fncs.PracovniPomer_GetLast(_userid)
+        _idpp = PracovniPomer_GetLast(_userid)
 
 
         ' _user keeps the ID the form was opened with; locking is allowed only while another

@@ -83,7 +83,7 @@ Public Class AX_RodinniPrislusnici
         Catch
             ' Layout errors are shown to the user, and the grid stays bound with whatever settings
             ' were already applied.
-            UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
 

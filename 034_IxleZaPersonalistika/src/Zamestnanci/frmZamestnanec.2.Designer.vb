@@ -28,6 +28,6 @@ Partial Class frmZamestnanec
     Friend WithEvents frm_Zamestnanec_Fill_Panel As System.Windows.Forms.Panel
     Friend WithEvents FilesView1 As Core.FilesView
     Friend WithEvents UltraToolTipManager1 As Infragistics.Win.UltraWinToolTip.UltraToolTipManager
-    Friend WithEvents CtlPracovniPomery1 As IxleZa.Personalistika.Zamestnanci.ctlPracovniPomery
+    Friend WithEvents CtlPracovniPomery1 As IxleZa.Personalistika.ctlPracovniPomery
 End Class
 End Namespace

@@ -1,9 +1,9 @@
 Imports System.Reflection
-Imports IxleZa.Personalistika.Core
-Imports IxleZa.Personalistika.Core.NETCore
-Imports IxleZa.Personalistika.Core.NETCore.Ciselniky
-Imports IxleZa.Personalistika.Core.NETCore.UserInterface
-Imports IxleZa.Personalistika.Core.CoreOld
+Imports Core
+Imports Core.NETCore
+Imports Core.NETCore.Ciselniky
+Imports Core.NETCore.UserInterface
+Imports Core.CoreOld
 
 Namespace Zamestnanci
 Partial Public Class frmZamestnanec

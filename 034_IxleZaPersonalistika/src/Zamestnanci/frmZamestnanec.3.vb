@@ -16,12 +16,12 @@ Partial Public Class frmZamestnanec
 
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles BtnOK.Click
         If Me.tJmeno.Text.Length = 0 Then
-            UI.MsgboxTranslated("Nebylo vyplněno jméno. ", MsgBoxStyle.Exclamation, "Uložit", "")
+            Ixleza.Controls.UI.MsgboxTranslated("Nebylo vyplněno jméno. ", MsgBoxStyle.Exclamation, "Uložit", "")
             Me.tJmeno.Select()
             Exit Sub
         End If
         If Me.tPrijmeni.Text.Length = 0 Then
-            UI.MsgboxTranslated("Nebylo vyplněno příjmení. ", MsgBoxStyle.Exclamation, "Uložit", "")
+            Ixleza.Controls.UI.MsgboxTranslated("Nebylo vyplněno příjmení. ", MsgBoxStyle.Exclamation, "Uložit", "")
             Me.tPrijmeni.Select()
             Exit Sub
         End If
@@ -177,7 +177,7 @@ Partial Public Class frmZamestnanec
             ' An exception in the two follow-up calls arrives here after the row is already
             ' updated. Answering No keeps the dialog open with the entered values so the user can
             ' try again.
-            If UI.MsgboxTranslated("Nezdarilo se ulozeni nastavenych hodnot." & vbCrLf & _
+            If Ixleza.Controls.UI.MsgboxTranslated("Nezdarilo se ulozeni nastavenych hodnot." & vbCrLf & _
                           "Exit dialog without saving?" & vbCrLf & vbCrLf & ex.ToString(), _
                           MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Chyba", "") = MsgBoxResult.Yes Then
                 Me.DialogResult = Windows.Forms.DialogResult.Cancel
@@ -351,7 +351,7 @@ Partial Public Class frmZamestnanec
                 ' Zamestnanec je uzivatelem, Uzivatele muzeme take deaktivovat
                 ' Dotaz: Take deaktivovat uzivatele?
                 If User.StavKarty(Me.iID).Stav = User.StavyKartyUzivatele.Aktivni Then
-                    If UI.MsgboxTranslated("Archivujete kartu zaměstnance. Tento zaměstnanec je zároveň uživatelem systému. Přejete si archivovat i kartu uživatele?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
+                    If Ixleza.Controls.UI.MsgboxTranslated("Archivujete kartu zaměstnance. Tento zaměstnanec je zároveň uživatelem systému. Přejete si archivovat i kartu uživatele?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                         User.Archivovat(Me.iID, reason)
                     End If
                 End If
@@ -362,7 +362,7 @@ Partial Public Class frmZamestnanec
             ' Zamestnanec je uzivatelem, Uzivatele taky aktivujeme??
             If User.JeUzivatel(Me.iID) = True Then
                 If User.StavKarty(Me.iID).Stav = User.StavyKartyUzivatele.Archivovan Then
-                    If UI.MsgboxTranslated("Aktivujete kartu zaměstnance. Přejete si nyní zároveň aktivovat kartu uživatele?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
+                    If Ixleza.Controls.UI.MsgboxTranslated("Aktivujete kartu zaměstnance. Přejete si nyní zároveň aktivovat kartu uživatele?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                         User.Aktivovat(Me.iID)
                     End If
                 End If

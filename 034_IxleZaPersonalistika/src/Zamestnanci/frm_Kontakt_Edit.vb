@@ -26,7 +26,7 @@ Public Class frm_Kontakt_Edit
             ' If no row has this ID, the controls stay empty and the type list is never filled.
             If dbReader.Read Then
 
-                Ciselniky.Ciselnik.FillList(31, cboTypKontaktu, 1, Val(dbReader("TypKontaktuID") & ""), False, " ", Core.CoreOld.enums_CntrSortType.None, Core.CoreOld.enums_CntrSortOrder.Ascending)
+                NETCore.Ciselniky.Ciselnik.FillList(31, cboTypKontaktu, 1, Val(dbReader("TypKontaktuID") & ""), False, " ", Core.CoreOld.enums_CntrSortType.None, Core.CoreOld.enums_CntrSortOrder.Ascending)
                 ' Appending "" turns a DBNull column into an empty string before Trim.
                 TxtKontakt.Text = Trim(dbReader("ObsahKontaktu") & "")
                 TxtPoznamka.Text = Trim(dbReader("Popis") & "")

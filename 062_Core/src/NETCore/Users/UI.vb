@@ -29,6 +29,19 @@ Public Class UI
     End Function
 
     ''' <summary>
+    ''' Naplni combo osobami daneho druhu (hodnota ID, text jmeno) podle GetList a vybere IDVybrany. S
+    ''' PrazdnaPolozka je na zacatku polozka -1.
+    ''' </summary>
+    Public Shared Sub FillListOfUsers(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDVybrany As Integer, ByVal Typ As Enums.UserTypes, ByVal VcetneArchivovanych As Boolean, ByVal VcetneSkrytych As Boolean, ByVal PrazdnaPolozka As Boolean)
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(-1, " ")
+        For Each ID As Integer In GetList(Typ, VcetneArchivovanych, VcetneSkrytych)
+            Cbo.Items.Add(ID, User.JmenoUzivatele(ID, ""))
+        Next
+        Cbo.Value = IDVybrany
+    End Sub
+
+    ''' <summary>
     ''' Zepta se prihlaseneho uzivatele na heslo; True, kdyz zadane heslo souhlasi s jeho uctem
     ''' (UZIVATELE_Ucty.Heslo).
     ''' </summary>

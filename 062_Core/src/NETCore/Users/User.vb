@@ -8,7 +8,7 @@ Public Class User
     ''' <summary>
     ''' Jmeno osoby (prijmeni a jmeno, v_UZIVATELE_Seznam.Uzivatel); NotFound, kdyz osoba neni.
     ''' </summary>
-    Public Shared Function JmenoUzivatele(ByVal IDUser As Integer, ByVal NotFound As String) As String
+    Public Shared Function JmenoUzivatele(ByVal IDUser As Integer, Optional ByVal NotFound As String = "") As String
         Dim cm As New SqlCommand("SELECT Uzivatel FROM v_UZIVATELE_Seznam WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", IDUser)
@@ -92,6 +92,132 @@ Public Class User
             Database.Close(cm)
         End Try
     End Sub
+#End Region
+
+#Region "Karta uzivatele"
+    Public Enum StavyKartyUzivatele
+        Neaktivni = 0
+        Archivovan = Neaktivni
+        Aktivni = 1
+    End Enum
+
+    ''' <summary>Stav karty uzivatele; u archivovane kdo a kdy ji archivoval.</summary>
+    Public Structure StavKartyUzivatele
+        Public Stav As StavyKartyUzivatele
+        Public IDArchivoval As Integer
+        Public DatumArchivace As String
+    End Structure
+
+    ''' <summary>True, kdyz osoba ID je uzivatelem systemu (UZIVATELE.Je_Uzivatel).</summary>
+    Public Shared Function JeUzivatel(ByVal ID As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT isnull(Je_Uzivatel,0) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return Val(cm.ExecuteScalar & "") = 1
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Aktivni karta uzivatele ma Je_Uzivatel_Aktivni = 1 a neni archivovana (Archivace).</summary>
+    Public Shared Function StavKarty(ByVal ID As Integer) As StavKartyUzivatele
+        Dim Result As New StavKartyUzivatele With {.Stav = StavyKartyUzivatele.Neaktivni, .IDArchivoval = -1, .DatumArchivace = ""}
+        Dim cm As New SqlCommand("SELECT Je_Uzivatel_Aktivni, Archivace, Uziv_ArchivovalID, Uziv_DatumArchivace FROM UZIVATELE WHERE ID=@ID", Database.Connection)
+        cm.Parameters.AddWithValue("@ID", ID)
+        Dim dr As SqlDataReader = cm.ExecuteReader
+        Try
+            If dr.Read Then
+                If Val(dr("Je_Uzivatel_Aktivni") & "") = 1 AndAlso Val(dr("Archivace") & "") <> 1 Then Result.Stav = StavyKartyUzivatele.Aktivni
+                Result.IDArchivoval = CInt(Val(dr("Uziv_ArchivovalID") & ""))
+                Result.DatumArchivace = dr("Uziv_DatumArchivace") & ""
+            End If
+        Finally
+            Database.Close(dr, cm)
+        End Try
+        Return Result
+    End Function
+
+    ''' <summary>Archivuje kartu uzivatele: uzivatel se uz neprihlasi.</summary>
+    Public Shared Sub Archivovat(ByVal ID As Integer, ByVal Duvod As String)
+        Dim cm As New SqlCommand("UPDATE UZIVATELE SET Je_Uzivatel_Aktivni=0, Archivace=1, Uziv_ArchivovalID=@Kdo, Uziv_DatumArchivace=getdate() WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Kdo", CurrentConnection.mdCurrent.User.ID)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    Public Shared Sub Aktivovat(ByVal ID As Integer)
+        Dim cm As New SqlCommand("UPDATE UZIVATELE SET Je_Uzivatel_Aktivni=1, Archivace=0, Uziv_ArchivovalID=NULL, Uziv_DatumArchivace=NULL WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Udela z osoby ID uzivatele systemu: zepta se na prihlasovaci jmeno a heslo a zalozi jeho
+    ''' ucet (UZIVATELE_Ucty). Vraci ID osoby, -1 pri zruseni.
+    ''' </summary>
+    Public Shared Function Add(ByVal ID As Integer) As Integer
+        Dim Login As String = "", Heslo As String = ""
+        If Not UcetDialog(Login, Heslo) Then Return -1
+        Dim cm As New SqlCommand("INSERT INTO UZIVATELE_Ucty (ID_Uzivatel, Login, Heslo, Je_Supervisor) VALUES (@ID, @Login, @Heslo, 0); " &
+                                 "UPDATE UZIVATELE SET Je_Uzivatel=1, Je_Uzivatel_Aktivni=1, Archivace=0 WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@Login", Login)
+            cm.Parameters.AddWithValue("@Heslo", Heslo)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+        Return ID
+    End Function
+
+    ''' <summary>Zmeni prihlasovaci jmeno a heslo uctu uzivatele ID.</summary>
+    Public Shared Sub Edit(ByVal ID As Integer)
+        Dim Login As String = "", Heslo As String = ""
+        Dim cm As New SqlCommand("SELECT Login, Heslo FROM UZIVATELE_Ucty WHERE ID_Uzivatel=@ID", Database.Connection)
+        cm.Parameters.AddWithValue("@ID", ID)
+        Dim dr As SqlDataReader = cm.ExecuteReader
+        Try
+            If dr.Read Then Login = dr("Login") & "" : Heslo = dr("Heslo") & ""
+        Finally
+            Database.Close(dr, cm)
+        End Try
+        If Not UcetDialog(Login, Heslo) Then Exit Sub
+        cm = New SqlCommand("UPDATE UZIVATELE_Ucty SET Login=@Login, Heslo=@Heslo WHERE ID_Uzivatel=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@Login", Login)
+            cm.Parameters.AddWithValue("@Heslo", Heslo)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    Private Shared Function UcetDialog(ByRef Login As String, ByRef Heslo As String) As Boolean
+        Using f As New Form, tLogin As New TextBox, tHeslo As New TextBox, ok As New Button, storno As New Button
+            f.Text = "Karta uživatele" : f.FormBorderStyle = FormBorderStyle.FixedDialog
+            f.StartPosition = FormStartPosition.CenterScreen : f.ClientSize = New Size(260, 100)
+            f.MinimizeBox = False : f.MaximizeBox = False
+            tLogin.Text = Login : tLogin.SetBounds(10, 10, 240, 20)
+            tHeslo.Text = Heslo : tHeslo.UseSystemPasswordChar = True : tHeslo.SetBounds(10, 40, 240, 20)
+            ok.Text = "OK" : ok.DialogResult = DialogResult.OK : ok.SetBounds(90, 70, 75, 23)
+            storno.Text = "Storno" : storno.DialogResult = DialogResult.Cancel : storno.SetBounds(175, 70, 75, 23)
+            f.Controls.AddRange(New Control() {tLogin, tHeslo, ok, storno})
+            f.AcceptButton = ok : f.CancelButton = storno
+            If f.ShowDialog <> DialogResult.OK OrElse Trim(tLogin.Text) = "" Then Return False
+            Login = Trim(tLogin.Text) : Heslo = tHeslo.Text
+        End Using
+        Return True
+    End Function
 #End Region
 
 End Class

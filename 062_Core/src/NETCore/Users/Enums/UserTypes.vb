@@ -5,5 +5,7 @@ Namespace NETCore.Users.Enums
 Public Enum UserTypes
     ''' <summary>Zamestnanci (UZIVATELE.Je_Zamestnanec).</summary>
     Employee = 2
+    ''' <summary>Vedouci (nadrizene osoby) jsou zamestnanci.</summary>
+    vedouci = Employee
 End Enum
 End Namespace

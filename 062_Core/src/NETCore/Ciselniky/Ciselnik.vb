@@ -1,0 +1,65 @@
+Namespace NETCore.Ciselniky
+''' <summary>
+''' Polozky ciselniku (a_Ciselnik podle CiselnikID) v combo boxech.
+''' </summary>
+Public Class Ciselnik
+
+    ''' <summary>
+    ''' Naplni combo polozkami ciselniku IDCiselnik (hodnota ID, text Val_Sloupec) a vybere
+    ''' IDVybrana. S PrazdnaPolozka je na zacatku polozka -1 s textem TextPrazdne.
+    ''' </summary>
+    Public Shared Sub FillList(ByVal IDCiselnik As Integer, ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, Optional ByVal Sloupec As Integer = 1, Optional ByVal IDVybrana As Integer = -1, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal TextPrazdne As String = "", Optional ByVal Razeni As CoreOld.enums_CntrSortType = CoreOld.enums_CntrSortType.None, Optional ByVal Smer As CoreOld.enums_CntrSortOrder = CoreOld.enums_CntrSortOrder.Ascending)
+        Dim Poradi As String
+        Select Case Razeni
+            Case CoreOld.enums_CntrSortType.Default : Poradi = "Val_" & Sloupec
+            Case CoreOld.enums_CntrSortType.ByCode : Poradi = "Val_2"
+            Case Else : Poradi = "isnull(SortIndex,0)"
+        End Select
+        If Smer = CoreOld.enums_CntrSortOrder.Descending Then Poradi &= " DESC"
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(-1, TextPrazdne)
+        Dim cm As New SqlCommand("SELECT ID, Val_" & CInt(Sloupec) & " AS Text FROM a_Ciselnik with (nolock) WHERE CiselnikID=@ID ORDER BY " & Poradi & ", ID", Database.Connection)
+        cm.Parameters.AddWithValue("@ID", IDCiselnik)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            rd = cm.ExecuteReader
+            While rd.Read
+                Cbo.Items.Add(CInt(rd("ID")), Trim(rd("Text") & ""))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Cbo.Value = IDVybrana
+    End Sub
+
+    ''' <summary>Text sloupce Val_Sloupec polozky ID; prazdny, kdyz polozka neni.</summary>
+    Public Shared Function GetItem(ByVal ID As Integer, Optional ByVal Sloupec As Integer = 1) As String
+        Return Core.Shared.Ciselniky.Ciselnik.GetItem(ID, Sloupec)
+    End Function
+
+    ''' <summary>
+    ''' ID prvni polozky ciselniku IDCiselnik, jejiz Val_Sloupec odpovida Text podle Metoda; -1,
+    ''' kdyz zadna neni.
+    ''' </summary>
+    Public Shared Function FindItem(ByVal IDCiselnik As Integer, ByVal Text As String, ByVal Metoda As Enums.MetodaHledani, Optional ByVal Sloupec As Integer = 1) As Integer
+        Dim Vzor As String
+        Select Case Metoda
+            Case Enums.MetodaHledani.Presne : Vzor = Text
+            Case Enums.MetodaHledani.Zacina : Vzor = Text & "%"
+            Case Enums.MetodaHledani.Konci : Vzor = "%" & Text
+            Case Else : Vzor = "%" & Text & "%"
+        End Select
+        Dim cm As New SqlCommand("SELECT min(ID) FROM a_Ciselnik with (nolock) WHERE CiselnikID=@ID AND Val_" & CInt(Sloupec) & " LIKE @Vzor", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDCiselnik)
+            cm.Parameters.AddWithValue("@Vzor", Vzor)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+End Class
+End Namespace

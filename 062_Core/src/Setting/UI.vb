@@ -1,0 +1,26 @@
+Namespace Setting
+''' <summary>
+''' Okno nastaveni programu otevrene na danem oddilu. Oddil SallaryGroups je seznam mzdovych
+''' skupin (MZDY_MzdoveSkupiny: nazvy), ktery se uklada pri zavreni okna.
+''' </summary>
+Public Class UI
+
+    Public Shared Sub ShowSetting(ByVal Section As Enums.SectionList, ByVal Modal As Boolean)
+        Dim da As New SqlDataAdapter("SELECT ID, Nazev FROM MZDY_MzdoveSkupiny ORDER BY Nazev", NETCore.Database.Connection)
+        Dim cb As New SqlCommandBuilder(da)
+        Dim dt As New DataTable
+        da.Fill(dt)
+        Dim f As New Form With {.Text = "Nastavení - mzdové skupiny", .StartPosition = FormStartPosition.CenterScreen, .ClientSize = New Size(360, 300)}
+        Dim g As New DataGridView With {.Dock = DockStyle.Fill, .DataSource = dt}
+        f.Controls.Add(g)
+        AddHandler g.DataBindingComplete, Sub() g.Columns("ID").Visible = False
+        AddHandler f.FormClosed, Sub()
+                                     g.EndEdit()
+                                     da.Update(dt)
+                                     NETCore.Database.Close(da)
+                                 End Sub
+        If Modal Then f.ShowDialog() : f.Dispose() Else f.Show()
+    End Sub
+
+End Class
+End Namespace
