@@ -20,6 +20,11 @@ Namespace Infragistics.Win.UltraWinSchedule
     ''' <summary>Date picker whose Value is a date, or Nothing (shown as NullDateLabel) when empty.</summary>
     Public Class UltraCalendarCombo
         Inherits UltraWinEditors.UltraDateTimeEditor
+        Implements System.ComponentModel.ISupportInitialize
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Event BeforeDropDown As CancelEventHandler
         Public Event AfterCloseUp As EventHandler
         Public Shadows ReadOnly Property DateButtons As New List(Of CalendarCombo.DateButton)

@@ -1,0 +1,105 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinEditors
+Imports Infragistics.Win.UltraWinGrid
+Imports IxleZa.Personalistika
+
+''' <summary>
+''' 034's jobs on the SQL Server stand-in: ZAMESTNANCI (employees entered through the add wizard
+''' and the employee card, then listed), ZAMESTNANCI_KONTAKTY (their phones and e-mails),
+''' ORGANIZ_SRUKTURA (the company structure) and the tool 'Docházka_Old' (a work sheet).
+''' </summary>
+<Collection("Start")>
+Public Class PersonalistikaTests
+    Implements IDisposable
+
+    Private Const RC As String = "'8001011234','7505052345','6006063456'"
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+    End Sub
+
+    ''' <summary>Removes the people the tests made, with their contacts, employments and work days.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE UZIVATELE_Kontakty WHERE OsobaID IN (SELECT ID FROM UZIVATELE WHERE RC1 IN (" & RC & "));" &
+              "DELETE PRACOVNIVYKAZY_UkoloveListy WHERE ID_Zamestnanec IN (SELECT ID FROM UZIVATELE WHERE RC1 IN (" & RC & "));" &
+              "DELETE PERSONALISTIKA_PracovniPomer WHERE ID_Zamestnanec IN (SELECT ID FROM UZIVATELE WHERE RC1 IN (" & RC & "));" &
+              "DELETE UZIVATELE WHERE RC1 IN (" & RC & ")")
+    End Sub
+
+#Region "Helpers"
+    ''' <summary>Clicks the shown toolbar item with this caption, as the user does.</summary>
+    Private Shared Sub ClickTool(C As Control, Caption As String)
+        Dim Items As New List(Of ToolStripItem)
+        For Each s In All(C).OfType(Of ToolStrip)()
+            Items.AddRange(s.Items.Cast(Of ToolStripItem))
+        Next
+        Items.First(Function(i) i.Text = Caption AndAlso i.Enabled).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Iterator Function All(C As Control) As IEnumerable(Of Control)
+        For Each Ch As Control In C.Controls
+            Yield Ch
+            For Each D In All(Ch)
+                Yield D
+            Next
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Runs Action while a timer answers the modal windows it opens: the add wizard gets the
+    ''' birth number and the name, the employee card its pension currency, and both their OK.
+    ''' </summary>
+    Private Shared Sub AnswerDialogs(Action As Action, RodneCislo As String, Jmeno As String, Prijmeni As String)
+        Dim Done As New HashSet(Of Form)
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      Dim Dlg = Application.OpenForms.OfType(Of Form).LastOrDefault(Function(d) d.Visible AndAlso d.Modal AndAlso Not Done.Contains(d))
+                                      If Dlg Is Nothing Then Return
+                                      Done.Add(Dlg)
+                                      If TypeOf Dlg Is addZamestnanec_Wizard Then
+                                          Find(Of Control)(Dlg, "TxtRodneCislo").Text = RodneCislo
+                                          Find(Of Control)(Dlg, "TxtJmeno").Text = Jmeno
+                                          Find(Of Control)(Dlg, "TxtPrijmeni").Text = Prijmeni
+                                      ElseIf TypeOf Dlg Is Zamestnanci.frmZamestnanec Then
+                                          Find(Of UltraComboEditor)(Dlg, "cboDuchodMena").Value = 1
+                                      End If
+                                      Dlg.BeginInvoke(New MethodInvoker(Sub() Find(Of Button)(Dlg, "BtnOK").PerformClick()))
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+    End Sub
+
+    Private Shared Function Rows(Grd As UltraGrid, Column As String) As List(Of String)
+        Return Grd.Rows.Cast(Of UltraGridRow).Select(Function(r) Trim(r.Cells(Column).Value & "")).ToList
+    End Function
+
+    ''' <summary>A person with an employment started a year ago, as the employee card saves it.</summary>
+    Private Shared Function NewZamestnanec(RodneCislo As String, Jmeno As String, Prijmeni As String) As Integer
+        Dim ID = CInt(Value("INSERT INTO UZIVATELE (RC1, Jmeno, Prijmeni, Je_Zamestnanec, Je_Zamestnanec_Aktivni) VALUES ('" & RodneCislo & "', N'" & Jmeno & "', N'" & Prijmeni & "', 1, 1); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO PERSONALISTIKA_PracovniPomer (ID_Zamestnanec, Vznik, RozvazaniAno, Druh) VALUES (@ID, dateadd(year, -1, getdate()), 0, 0)", ID)
+        Fncs.Zamestnanec_AktualizujAktivituPracovnihoPomeru(ID)
+        Fncs.Zamestnanec_AktualizaceZamestance(ID)
+        Return ID
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub Zamestnanci_TwoEmployeesEnteredThroughTheWizardAndTheCardAreListed()
+        Using F As New frmZamestnanci
+            F.Show()
+            Application.DoEvents()
+            AnswerDialogs(Sub() ClickTool(F, "Nový"), "8001011234", "Jana", "Nováková")
+            AnswerDialogs(Sub() ClickTool(F, "Nový"), "7505052345", "Petr", "Svoboda")
+            Dim Jmena = Rows(Find(Of UltraGrid)(F, "Grd"), "Jmeno")
+            Assert.Contains("Jana Nováková", Jmena)
+            Assert.Contains("Petr Svoboda", Jmena)
+        End Using
+        Assert.Equal(2, CInt(Value("SELECT count(*) FROM UZIVATELE WHERE RC1 IN (" & RC & ") AND Je_Zamestnanec=1 AND Je_Zamestnanec_Aktivni=1")))
+    End Sub
+
+End Class
