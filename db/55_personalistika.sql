@@ -23,12 +23,10 @@ ALTER TABLE UZIVATELE ADD RC1 nvarchar(20) NULL, Rodne_Jmeno nvarchar(50) NULL, 
 GO
 
 -- Company structure (Zamestnanci_Struktura): branches and centres with their number, name and
--- whether the tree shows them expanded.
+-- whether the tree shows them expanded (90_seed.sql gives the seeded branch its number and name).
 ALTER TABLE PROVOZOVNY ADD Cislo nvarchar(20) NULL, Nazev nvarchar(100) NULL, Expanded int NULL
 GO
 ALTER TABLE PROVOZOVNY_CIS_Strediska ADD Expanded int NULL
-GO
-UPDATE PROVOZOVNY SET Cislo = N'01', Nazev = NazevFirmy WHERE ID = 1
 GO
 
 -- Employments: start (Vznik), end (RozvazaniAno, RozvazaniDen), kind (Druh 0 indefinite, 1 fixed

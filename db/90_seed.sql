@@ -10,7 +10,7 @@ VALUES (1, N'Vzorová firma s.r.o.', N'Dlouhá 12', N'Praha 1', N'110 00', N'Pra
 SET IDENTITY_INSERT GLOBAL_SidloFirmy OFF
 GO
 SET IDENTITY_INSERT PROVOZOVNY ON
-INSERT INTO PROVOZOVNY (ID, NazevFirmy, ADR_JakoSidlo) VALUES (1, N'Vzorová firma s.r.o.', 1)
+INSERT INTO PROVOZOVNY (ID, NazevFirmy, ADR_JakoSidlo, Cislo, Nazev) VALUES (1, N'Vzorová firma s.r.o.', 1, N'01', N'Vzorová firma s.r.o.')
 SET IDENTITY_INSERT PROVOZOVNY OFF
 GO
 

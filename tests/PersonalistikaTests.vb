@@ -14,14 +14,22 @@ Public Class PersonalistikaTests
     Implements IDisposable
 
     Private Const RC As String = "'8001011234','7505052345','6006063456'"
+    Private ReadOnly Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
 
     Public Sub New(Fixture As StartFixture)
+        ' The part reads and writes dates in the Czech form (d.M.yyyy), as on its users' machines.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+        ' The start takes the language from the connect dialog; a Czech user here.
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
     End Sub
 
     ''' <summary>Removes the people the tests made, with their contacts, employments and work days.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
+        Threading.Thread.CurrentThread.CurrentCulture = Culture
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
         Value("DELETE UZIVATELE_Kontakty WHERE OsobaID IN (SELECT ID FROM UZIVATELE WHERE RC1 IN (" & RC & "));" &
               "DELETE PRACOVNIVYKAZY_UkoloveListy WHERE ID_Zamestnanec IN (SELECT ID FROM UZIVATELE WHERE RC1 IN (" & RC & "));" &
               "DELETE PERSONALISTIKA_PracovniPomer WHERE ID_Zamestnanec IN (SELECT ID FROM UZIVATELE WHERE RC1 IN (" & RC & "));" &
@@ -100,6 +108,68 @@ Public Class PersonalistikaTests
             Assert.Contains("Petr Svoboda", Jmena)
         End Using
         Assert.Equal(2, CInt(Value("SELECT count(*) FROM UZIVATELE WHERE RC1 IN (" & RC & ") AND Je_Zamestnanec=1 AND Je_Zamestnanec_Aktivni=1")))
+    End Sub
+
+    <Fact>
+    Public Sub ZamestnanciKontakty_ContactsEnteredOnTheCardAreShown()
+        Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
+        Using Karta As New Zamestnanci.frmZamestnanec(ID, False)
+            Karta.Show()
+            Application.DoEvents()
+            Dim Kontakty = Find(Of Control)(Karta, "AX_Kontakt1")
+            For Each Kontakt In {New With {.Typ = 423, .Text = "777 123 456"}, New With {.Typ = 424, .Text = "eva.mala@firma.cz"}}
+                Using Tick As New Timer With {.Interval = 100}
+                    AddHandler Tick.Tick, Sub()
+                                              Dim Dlg = Application.OpenForms.OfType(Of Zamestnanci.frm_Kontakt_Edit).FirstOrDefault(Function(d) d.Visible)
+                                              If Dlg Is Nothing Then Return
+                                              Tick.Stop()
+                                              Find(Of UltraComboEditor)(Dlg, "cboTypKontaktu").Value = Kontakt.Typ
+                                              Find(Of Control)(Dlg, "TxtKontakt").Text = Kontakt.Text
+                                              Dlg.BeginInvoke(New MethodInvoker(Sub() Find(Of Button)(Dlg, "BtnOK").PerformClick()))
+                                          End Sub
+                    Tick.Start()
+                    ClickTool(Kontakty, "Nový")
+                End Using
+            Next
+            Assert.Equal(2, Find(Of UltraGrid)(Kontakty, "Grd").Rows.Count)
+        End Using
+        Using F As New frmZamestnanciPrehled
+            F.Show()
+            Application.DoEvents()
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Dim Radek = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = ID)
+            Assert.Equal("Tel.: 777 123 456", Radek.Cells("Telefon").Value)
+            Assert.Equal("Email: eva.mala@firma.cz", Radek.Cells("Email").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StrukturaFirmy_ShowsTheCompanyAndTheEmployeesWithoutASuperior()
+        Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
+        Using F As New FrmStrukturaFirmy
+            F.Show()
+            Application.DoEvents()
+            Assert.Contains("(01) - Vzorová firma s.r.o.", Rows(Find(Of UltraGrid)(Find(Of Control)(F, "Zamestnanci_Struktura1"), "Grd"), "Nazev"))
+            Assert.Contains("Eva Malá", Rows(Find(Of UltraGrid)(Find(Of Control)(F, "Zamestnanci_Seznam1"), "Grd"), "Zamestnanec"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DochazkaOld_TheWorkSheetListsTheMonthAndTakesAHoliday()
+        Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
+        Using F As New PracovniVykazy.frm_UkoloveListy(ID, True)
+            F.Show()
+            Application.DoEvents()
+            Dim Listy = Find(Of PracovniVykazy.AX_UkoloveListy)(F, "AX_UkoloveListy1")
+            Dim Grd = Find(Of UltraGrid)(Listy, "Grd")
+            Assert.Equal(Date.DaysInMonth(Now.Year, Now.Month), Grd.Rows.Count)
+            ' Day 2 of this month, picked in the grid, becomes a holiday day through the context menu.
+            Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("den").Value) = 2).Selected = True
+            Grd.ContextMenu.MenuItems.Cast(Of MenuItem).Single(Function(m) m.Text = "Dovolená").PerformClick()
+            Application.DoEvents()
+            Assert.Equal("Dovolená", Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("den").Value) = 2).Cells("druhprace").Value)
+        End Using
+        Assert.Equal(2, CInt(Value("SELECT DruhPrace FROM PRACOVNIVYKAZY_UkoloveListy WHERE ID_Zamestnanec=@ID AND Den=2", ID)))
     End Sub
 
 End Class
