@@ -198,3 +198,78 @@ CREATE TABLE UZIVATELE_BankovniUcty (
     Podepsano_Datum datetime NULL
 )
 GO
+
+-- Trainings and exams on the employee card (AX_Dependants, frm_Skoleni_Edit): Typ 1 training,
+-- 0 exam; Druh an a_Ciselnik item.
+CREATE TABLE UZIVATELE_Skoleni (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Uzivatel int NULL,
+    Typ int NULL,
+    Druh int NULL,
+    Specifikace nvarchar(255) NULL,
+    PlatnostOd datetime NULL,
+    PlatnostDo datetime NULL,
+    PlatnostNeomezena int NULL
+)
+GO
+
+-- Rewards and fines, allowances and deductions of an employment (AX_Odmeny, AX_Priplatky,
+-- AX_Srazky and their cls_ classes): active, locked, who entered and who cancelled them.
+CREATE TABLE PERSONALISTIKA_OdmenyPokuty (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Zamestnanec int NULL,
+    ID_PracovniPomer int NULL,
+    ID_Druh int NULL,
+    Styl int NULL,
+    Popis nvarchar(255) NULL,
+    Castka decimal(18,2) NULL,
+    Castka_Mena int NULL,
+    Vyplata_Mesic int NULL,
+    Vyplata_Rok int NULL,
+    Vyplata_Value int NULL,
+    Aktivni int NULL,
+    Zamknuto int NULL,
+    DatumZavedeni datetime NULL,
+    Zapsal int NULL,
+    Zavedl int NULL,
+    Zrusil int NULL
+)
+GO
+CREATE TABLE PERSONALISTIKA_Priplatky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Zamestnanec int NULL,
+    ID_PracovniPomer int NULL,
+    ID_Druh int NULL,
+    Styl int NULL,
+    Popis nvarchar(255) NULL,
+    Castka decimal(18,2) NULL,
+    Castka_Mena int NULL,
+    Vyplata_Mesic int NULL,
+    Vyplata_Rok int NULL,
+    Vyplata_Value int NULL,
+    Aktivni int NULL,
+    Zamknuto int NULL,
+    DatumZavedeni datetime NULL,
+    Zapsal int NULL,
+    Zavedl int NULL,
+    Zrusil int NULL
+)
+GO
+CREATE TABLE PERSONALISTIKA_SrazkyZeMzdy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Zamestnanec int NULL,
+    ID_PracovniPomer int NULL,
+    ID_Srazka int NULL,
+    SrazkaKym nvarchar(100) NULL,
+    CisloUctu nvarchar(50) NULL,
+    VyseCelkova decimal(18,2) NULL,
+    PocetSrazek int NULL,
+    PrvniSrazka_Mesic int NULL,
+    PrvniSrazka_Rok int NULL,
+    Aktivni int NULL,
+    Zamknuto int NULL,
+    DatumZavedeni datetime NULL,
+    Zapsal int NULL,
+    Zrusil int NULL
+)
+GO

@@ -58,29 +58,40 @@ Public Class PersonalistikaTests
 
     ''' <summary>
     ''' Runs Action while a timer answers the modal windows it opens: the add wizard gets the
-    ''' birth number and the name, the employee card its pension currency, and both their OK.
+    ''' birth number and the name, the employee card its pension currency, and both their OK; a
+    ''' message box is closed and counted; a window still open after its OK gets Storno. Returns
+    ''' the number of message boxes.
     ''' </summary>
-    Private Shared Sub AnswerDialogs(Action As Action, RodneCislo As String, Jmeno As String, Prijmeni As String)
-        Dim Done As New HashSet(Of Form)
+    Private Shared Function AnswerDialogs(Action As Action, RodneCislo As String, Jmeno As String, Prijmeni As String) As Integer
+        Dim Seen As New HashSet(Of Form), Stornoed As New HashSet(Of Form), Messages As Integer
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
-                                      Dim Dlg = Application.OpenForms.OfType(Of Form).LastOrDefault(Function(d) d.Visible AndAlso d.Modal AndAlso Not Done.Contains(d))
-                                      If Dlg Is Nothing Then Return
-                                      Done.Add(Dlg)
-                                      If TypeOf Dlg Is addZamestnanec_Wizard Then
-                                          Find(Of Control)(Dlg, "TxtRodneCislo").Text = RodneCislo
-                                          Find(Of Control)(Dlg, "TxtJmeno").Text = Jmeno
-                                          Find(Of Control)(Dlg, "TxtPrijmeni").Text = Prijmeni
-                                      ElseIf TypeOf Dlg Is Zamestnanci.frmZamestnanec Then
-                                          Find(Of UltraComboEditor)(Dlg, "cboDuchodMena").Value = 1
+                                      Dim Dlg = Application.OpenForms.OfType(Of Form).LastOrDefault(Function(d) d.Visible AndAlso d.Modal)
+                                      If Dlg Is Nothing OrElse Stornoed.Contains(Dlg) Then Return
+                                      If Not (TypeOf Dlg Is addZamestnanec_Wizard OrElse TypeOf Dlg Is Zamestnanci.frmZamestnanec) Then
+                                          Messages += 1
+                                          Dlg.Close()
+                                      ElseIf Seen.Contains(Dlg) Then
+                                          Stornoed.Add(Dlg)
+                                          Dlg.BeginInvoke(New MethodInvoker(Sub() Find(Of Button)(Dlg, "BtnStorno").PerformClick()))
+                                      Else
+                                          Seen.Add(Dlg)
+                                          If TypeOf Dlg Is addZamestnanec_Wizard Then
+                                              Find(Of Control)(Dlg, "TxtRodneCislo").Text = RodneCislo
+                                              Find(Of Control)(Dlg, "TxtJmeno").Text = Jmeno
+                                              Find(Of Control)(Dlg, "TxtPrijmeni").Text = Prijmeni
+                                          Else
+                                              Find(Of UltraComboEditor)(Dlg, "cboDuchodMena").Value = 1
+                                          End If
+                                          Dlg.BeginInvoke(New MethodInvoker(Sub() Find(Of Button)(Dlg, "BtnOK").PerformClick()))
                                       End If
-                                      Dlg.BeginInvoke(New MethodInvoker(Sub() Find(Of Button)(Dlg, "BtnOK").PerformClick()))
                                   End Sub
             Tick.Start()
             Action()
             Tick.Stop()
         End Using
-    End Sub
+        Return Messages
+    End Function
 
     Private Shared Function Rows(Grd As UltraGrid, Column As String) As List(Of String)
         Return Grd.Rows.Cast(Of UltraGridRow).Select(Function(r) Trim(r.Cells(Column).Value & "")).ToList
@@ -108,6 +119,37 @@ Public Class PersonalistikaTests
             Assert.Contains("Petr Svoboda", Jmena)
         End Using
         Assert.Equal(2, CInt(Value("SELECT count(*) FROM UZIVATELE WHERE RC1 IN (" & RC & ") AND Je_Zamestnanec=1 AND Je_Zamestnanec_Aktivni=1")))
+    End Sub
+
+    <Fact>
+    Public Sub Zamestnanci_ABirthNumberOfAnActiveEmployeeIsRefusedAndLeavesNoRow()
+        NewZamestnanec("6006063456", "Eva", "Malá")
+        Dim Pocet = CInt(Value("SELECT count(*) FROM UZIVATELE"))
+        Using F As New frmZamestnanci
+            F.Show()
+            Application.DoEvents()
+            Assert.Equal(1, AnswerDialogs(Sub() ClickTool(F, "Nový"), "6006063456", "Eva", "Jiná"))
+        End Using
+        Assert.Equal(Pocet, CInt(Value("SELECT count(*) FROM UZIVATELE")))
+        Assert.Equal("Malá", Value("SELECT Prijmeni FROM UZIVATELE WHERE RC1='6006063456'"))
+    End Sub
+
+    <Fact>
+    Public Sub Zamestnanci_AnArchivedCardLeavesTheContactsOverview()
+        Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
+        Using Karta As New Zamestnanci.frmZamestnanec(ID, False)
+            Karta.Show()
+            Application.DoEvents()
+            Dim Archivace = Find(Of Core.DescButtonVertical)(Karta, "btnZamestnanec")
+            Archivace.Controls.OfType(Of Button).Single().PerformClick()
+            Assert.StartsWith("Karta zaměstnance ja archivována", Archivace.LabelText)
+        End Using
+        Assert.Equal(0, CInt(Value("SELECT Je_Zamestnanec_Aktivni FROM UZIVATELE WHERE ID=@ID", ID)))
+        Using F As New frmZamestnanciPrehled
+            F.Show()
+            Application.DoEvents()
+            Assert.DoesNotContain(ID, Find(Of UltraGrid)(F, "Grd").Rows.Cast(Of UltraGridRow).Select(Function(r) CInt(r.Cells("ID").Value)))
+        End Using
     End Sub
 
     <Fact>
