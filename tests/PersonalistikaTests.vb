@@ -59,8 +59,8 @@ Public Class PersonalistikaTests
     ''' <summary>
     ''' Runs Action while a timer answers the modal windows it opens: the add wizard gets the
     ''' birth number and the name, the employee card its pension currency, and both their OK; a
-    ''' message box is closed and counted; a window still open after its OK gets Storno. Returns
-    ''' the number of message boxes.
+    ''' message box is closed and counted, and the window that stays open behind it gets Storno.
+    ''' Returns the number of message boxes.
     ''' </summary>
     Private Shared Function AnswerDialogs(Action As Action, RodneCislo As String, Jmeno As String, Prijmeni As String) As Integer
         Dim Seen As New HashSet(Of Form), Stornoed As New HashSet(Of Form), Messages As Integer
@@ -71,10 +71,10 @@ Public Class PersonalistikaTests
                                       If Not (TypeOf Dlg Is addZamestnanec_Wizard OrElse TypeOf Dlg Is Zamestnanci.frmZamestnanec) Then
                                           Messages += 1
                                           Dlg.Close()
-                                      ElseIf Seen.Contains(Dlg) Then
+                                      ElseIf Seen.Contains(Dlg) AndAlso Messages > 0 Then
                                           Stornoed.Add(Dlg)
                                           Dlg.BeginInvoke(New MethodInvoker(Sub() Find(Of Button)(Dlg, "BtnStorno").PerformClick()))
-                                      Else
+                                      ElseIf Not Seen.Contains(Dlg) Then
                                           Seen.Add(Dlg)
                                           If TypeOf Dlg Is addZamestnanec_Wizard Then
                                               Find(Of Control)(Dlg, "TxtRodneCislo").Text = RodneCislo

@@ -7,7 +7,13 @@ Public Class UI
 
     Public Shared Sub ShowSetting(ByVal Section As Enums.SectionList, ByVal Modal As Boolean)
         Dim da As New SqlDataAdapter("SELECT ID, Nazev FROM MZDY_MzdoveSkupiny ORDER BY Nazev", NETCore.Database.Connection)
-        Dim cb As New SqlCommandBuilder(da)
+        da.InsertCommand = New SqlCommand("INSERT INTO MZDY_MzdoveSkupiny (Nazev) VALUES (@Nazev)", da.SelectCommand.Connection)
+        da.InsertCommand.Parameters.Add("@Nazev", SqlDbType.NVarChar, 100, "Nazev")
+        da.UpdateCommand = New SqlCommand("UPDATE MZDY_MzdoveSkupiny SET Nazev=@Nazev WHERE ID=@ID", da.SelectCommand.Connection)
+        da.UpdateCommand.Parameters.Add("@Nazev", SqlDbType.NVarChar, 100, "Nazev")
+        da.UpdateCommand.Parameters.Add("@ID", SqlDbType.Int, 0, "ID")
+        da.DeleteCommand = New SqlCommand("DELETE FROM MZDY_MzdoveSkupiny WHERE ID=@ID", da.SelectCommand.Connection)
+        da.DeleteCommand.Parameters.Add("@ID", SqlDbType.Int, 0, "ID")
         Dim dt As New DataTable
         da.Fill(dt)
         Dim f As New Form With {.Text = "Nastavení - mzdové skupiny", .StartPosition = FormStartPosition.CenterScreen, .ClientSize = New Size(360, 300)}
