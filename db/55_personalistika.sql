@@ -29,11 +29,17 @@ GO
 ALTER TABLE PROVOZOVNY_CIS_Strediska ADD Expanded int NULL
 GO
 
--- Employments: start (Vznik), end (RozvazaniAno, RozvazaniDen), kind (Druh 0 indefinite, 1 fixed
--- term, 2 other; Forma an a_Ciselnik item), working state and salary group.
-ALTER TABLE PERSONALISTIKA_PracovniPomer ADD Vznik datetime NULL, RozvazaniAno int NULL, RozvazaniDen datetime NULL,
-    Druh int NULL, Forma int NULL, DelkaUvazku nvarchar(50) NULL, ID_PracovniStav int NULL, UnDeletable int NULL,
-    ID_MzdovaSkupina int NULL
+-- Employments (frmPracovniPomer): start (Vznik), end (RozvazaniAno, RozvazaniDen, reason and
+-- request), kind (Druh 0 indefinite, 1 fixed term, 2 other; Forma an a_Ciselnik item), probation,
+-- pay, working time, working state and salary group.
+ALTER TABLE PERSONALISTIKA_PracovniPomer ADD Vznik datetime NULL, Vznik_Value int NULL, RozvazaniAno int NULL,
+    RozvazaniDen datetime NULL, RozvazaniDen_Value int NULL, RozvazaniZadost datetime NULL, RozvazaniDuvod int NULL,
+    Druh int NULL, Forma int NULL, DobaDo datetime NULL, ZkusebniDoba nvarchar(50) NULL, ZkusebniDobaMJ int NULL,
+    ZakladniPlat decimal(18,2) NULL, PlatovaTrida int NULL, HodinovaMzda decimal(18,2) NULL,
+    DelkaUvazku decimal(10,2) NULL, DelkaUvazkuMJ int NULL, Napln nvarchar(600) NULL, SlevaDane int NULL,
+    MZDA_naUcet int NULL, MZDA_Ucet nvarchar(80) NULL, Stravenky_Narok int NULL, Koeficient_Odmen decimal(18,2) NULL,
+    Odmena_Pevna decimal(18,2) NULL, Koeficient_Osobni decimal(18,2) NULL, MimoRozpocet int NULL,
+    ID_PracovniStav int NULL, UnDeletable int NULL, ID_MzdovaSkupina int NULL
 GO
 
 -- An employee's contacts (AX_Kontakt, frm_Kontakt_Edit); TypKontaktuID is an a_Ciselnik item
