@@ -214,4 +214,38 @@ Public Class PersonalistikaTests
         Assert.Equal(2, CInt(Value("SELECT DruhPrace FROM PRACOVNIVYKAZY_UkoloveListy WHERE ID_Zamestnanec=@ID AND Den=2", ID)))
     End Sub
 
+    <Fact>
+    Public Sub StrukturaFirmy_SavingACardWithAnEmploymentNotYetStartedKeepsTheEmployeeOut()
+        Dim ID = CInt(Value("INSERT INTO UZIVATELE (RC1, Jmeno, Prijmeni, Je_Zamestnanec, Je_Zamestnanec_Aktivni, PracovniPomer_Aktivni) VALUES ('6006063456', N'Eva', N'Malá', 1, 1, 1); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO PERSONALISTIKA_PracovniPomer (ID_Zamestnanec, Vznik, RozvazaniAno, Druh, Aktivni) VALUES (@ID, dateadd(month, 1, getdate()), 0, 0, 1)", ID)
+        Using Karta As New Zamestnanci.frmZamestnanec(ID, False)
+            Karta.Show()
+            Application.DoEvents()
+            Find(Of UltraComboEditor)(Karta, "cboDuchodMena").Value = 1
+            Find(Of Button)(Karta, "BtnOK").PerformClick()
+        End Using
+        ' 2: one employment that starts later (enumPracovniPomerStav.BudeNastoupen), none in force.
+        Assert.Equal(2, CInt(Value("SELECT PracovniPomer_Aktivni FROM UZIVATELE WHERE ID=@ID", ID)))
+        Assert.Equal(0, CInt(Value("SELECT Aktivni FROM PERSONALISTIKA_PracovniPomer WHERE ID_Zamestnanec=@ID", ID)))
+        Using F As New FrmStrukturaFirmy
+            F.Show()
+            Application.DoEvents()
+            Assert.DoesNotContain("Eva Malá", Rows(Find(Of UltraGrid)(Find(Of Control)(F, "Zamestnanci_Seznam1"), "Grd"), "Zamestnanec"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DochazkaOld_DaysBeforeTheEmploymentStartAreNotWorkDays()
+        Dim ID = CInt(Value("INSERT INTO UZIVATELE (RC1, Jmeno, Prijmeni, Je_Zamestnanec, Je_Zamestnanec_Aktivni) VALUES ('6006063456', N'Eva', N'Malá', 1, 1); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO PERSONALISTIKA_PracovniPomer (ID_Zamestnanec, Vznik, RozvazaniAno, Druh) VALUES (@ID, '" & Format(New Date(Now.Year, Now.Month, 10), "yyyy-MM-dd") & "', 0, 0)", ID)
+        Using F As New PracovniVykazy.frm_UkoloveListy(ID, True)
+            F.Show()
+            Application.DoEvents()
+            Dim Dny = Find(Of UltraGrid)(Find(Of Control)(F, "AX_UkoloveListy1"), "Grd").Rows.Cast(Of UltraGridRow).ToDictionary(Function(r) CInt(r.Cells("den").Value), Function(r) r)
+            Assert.Equal("<není zaměstnanec>", Dny(9).Cells("druhprace").Value)
+            Assert.True(CBool(Dny(9).Cells("Locked").Value))
+            Assert.NotEqual("<není zaměstnanec>", Dny(10).Cells("druhprace").Value & "")
+        End Using
+    End Sub
+
 End Class
