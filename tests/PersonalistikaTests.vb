@@ -210,6 +210,8 @@ Public Class PersonalistikaTests
             Grd.ContextMenu.MenuItems.Cast(Of MenuItem).Single(Function(m) m.Text = "Dovolená").PerformClick()
             Application.DoEvents()
             Assert.Equal("Dovolená", Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("den").Value) = 2).Cells("druhprace").Value)
+            ' Closing takes the form's handlers off the date picker's shared events.
+            F.Close()
         End Using
         Assert.Equal(2, CInt(Value("SELECT DruhPrace FROM PRACOVNIVYKAZY_UkoloveListy WHERE ID_Zamestnanec=@ID AND Den=2", ID)))
     End Sub
@@ -245,6 +247,7 @@ Public Class PersonalistikaTests
             Assert.Equal("<není zaměstnanec>", Dny(9).Cells("druhprace").Value)
             Assert.True(CBool(Dny(9).Cells("Locked").Value))
             Assert.NotEqual("<není zaměstnanec>", Dny(10).Cells("druhprace").Value & "")
+            F.Close()
         End Using
     End Sub
 
