@@ -404,6 +404,7 @@ Namespace Infragistics.Win.UltraWinEditors
         ''' <summary>Empties the editor: its items and its text.</summary>
         Public Sub Clear()
             Items.Clear()
+            Value = Nothing
             Text = ""
         End Sub
         Private _valueList As ValueList

@@ -282,7 +282,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property Scrollbars As Scrollbars
         Public Property SplitterBarVerticalAppearance As New Appearance
         Public Property UseFixedHeaders As Boolean
-        Friend ReadOnly Grid As UltraGrid
+        Public ReadOnly Grid As UltraGrid
         Friend Sub New(grid As UltraGrid)
             Me.Grid = grid
             Bands = New BandsCollection(Me)
@@ -929,6 +929,14 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Grid.ActiveRow Is Me
             End Get
         End Property
+        Public Property Activated As Boolean
+            Get
+                Return IsActiveRow
+            End Get
+            Set(value As Boolean)
+                If value Then Grid.ActiveRow = Me
+            End Set
+        End Property
         Public ReadOnly Property ParentRow As UltraGridRow
             Get
                 Return Nothing
@@ -962,7 +970,17 @@ Namespace Infragistics.Win.UltraWinGrid
                 Shown.Selected = value
             End Set
         End Property
+        Private _expanded As Boolean
         Public Property Expanded As Boolean
+            Get
+                Return _expanded
+            End Get
+            Set(value As Boolean)
+                If value = _expanded Then Return
+                _expanded = value
+                Grid.RaiseRowExpansion(Me)
+            End Set
+        End Property
         Public Sub ExpandAll()
             Expanded = True
         End Sub
@@ -1359,6 +1377,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event AfterRowUpdate As EventHandler(Of RowEventArgs)
         Public Event AfterSelectChange As EventHandler(Of AfterSelectChangeEventArgs)
         Public Event AfterSortChange As EventHandler
+        Public Event AfterRowExpanded As EventHandler(Of RowEventArgs)
+        Public Event AfterRowCollapsed As EventHandler(Of RowEventArgs)
         Public Event PropertyChanged As PropertyChangedEventHandler
         Public Event BeforeCellActivate As EventHandler(Of CancelableCellEventArgs)
         Public Event BeforeSelectChange As EventHandler(Of BeforeSelectChangeEventArgs)
@@ -1409,6 +1429,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Protected Overrides Sub OnScroll(e As ScrollEventArgs)
             MyBase.OnScroll(e)
             If e.ScrollOrientation = ScrollOrientation.VerticalScroll Then RaiseEvent AfterRowRegionScroll(Me, New RowScrollRegionEventArgs(ActiveRowScrollRegion))
+        End Sub
+
+        Friend Sub RaiseRowExpansion(row As UltraGridRow)
+            If row.Expanded Then RaiseEvent AfterRowExpanded(Me, New RowEventArgs(row)) Else RaiseEvent AfterRowCollapsed(Me, New RowEventArgs(row))
         End Sub
 
         Friend Function RowOf(r As DataGridViewRow) As UltraGridRow

@@ -1,21 +1,25 @@
 Partial Public Class CoreOld
     ''' <summary>
-    ''' Razeni polozek ciselniku pri plneni seznamu (Ciselnik.FillList): bez razeni, nebo podle
-    ''' zobrazeneho sloupce.
+    ''' (Cisla podle volajicich: CType(-1, ...) je bez razeni, CType(1, ...) vzestupne.)
+    ''' Podle ceho Ciselnik.FillList radi polozky: None a NotSet poradim polozek v ciselniku
+    ''' (SortIndex), Default zobrazovanym textem, ByCode kodem (Val_2).
     ''' </summary>
     Public Enum enums_CntrSortType
-        stNone = -1
-        stText = 1
+        None = -1
+        NotSet = 0
+        [Default] = 1
+        ByCode = 2
         ' Jmena, ktera casti pouzivaji pro tytez hodnoty.
-        None = stNone
-        Text = stText
+        stNone = None
+        stText = [Default]
+        Text = [Default]
     End Enum
 
-    ''' <summary>Smer razeni polozek ciselniku.</summary>
+    ''' <summary>Smer razeni polozek v Ciselnik.FillList.</summary>
     Public Enum enums_CntrSortOrder
-        soAscending = 1
-        soDescending = 2
-        Ascending = soAscending
-        Descending = soDescending
+        Ascending = 1
+        Descending = 2
+        soAscending = Ascending
+        soDescending = Descending
     End Enum
 End Class

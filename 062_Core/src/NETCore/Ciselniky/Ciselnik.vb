@@ -1,6 +1,6 @@
 Namespace NETCore.Ciselniky
 ''' <summary>
-''' Polozky ciselniku (a_Ciselnik) pro seznamy ve formularich. GetItem drzi
+''' Polozky ciselniku (a_Ciselnik podle CiselnikID) v combo boxech. GetItem drzi
 ''' Core.Shared.Ciselniky.Ciselnik (038); tato trida ji dedi.
 ''' </summary>
 Public Class Ciselnik
@@ -13,27 +13,56 @@ Public Class Ciselnik
     End Enum
 
     ''' <summary>
-    ''' Naplni seznam polozkami ciselniku CiselnikID (text ze sloupce Val_Sloupec, hodnota ID) a
-    ''' vybere SelectedID. S AddEmpty je prvni polozka EmptyText s hodnotou -1.
+    ''' Naplni combo polozkami ciselniku IDCiselnik (hodnota ID, text Val_Sloupec) a vybere
+    ''' IDVybrana. S PrazdnaPolozka je na zacatku polozka -1 s textem TextPrazdne.
     ''' </summary>
-    Public Shared Sub FillList(ByVal CiselnikID As Integer, ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Sloupec As Integer, ByVal SelectedID As Integer, ByVal AddEmpty As Boolean, ByVal EmptyText As String, ByVal SortType As CoreOld.enums_CntrSortType, ByVal SortOrder As CoreOld.enums_CntrSortOrder)
-        Dim Poradi As String = "SortIndex, ID"
-        If SortType <> CoreOld.enums_CntrSortType.stNone Then Poradi = "Val_" & Sloupec & If(SortOrder = CoreOld.enums_CntrSortOrder.soDescending, " DESC", "")
-        Dim cm As New SqlCommand("SELECT ID, Val_" & Sloupec & " AS Text FROM a_Ciselnik WHERE CiselnikID=@ID ORDER BY " & Poradi, Database.Connection)
+    Public Shared Sub FillList(ByVal IDCiselnik As Integer, ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, Optional ByVal Sloupec As Integer = 1, Optional ByVal IDVybrana As Integer = -1, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal TextPrazdne As String = "", Optional ByVal Razeni As CoreOld.enums_CntrSortType = CoreOld.enums_CntrSortType.None, Optional ByVal Smer As CoreOld.enums_CntrSortOrder = CoreOld.enums_CntrSortOrder.Ascending)
+        Dim Poradi As String
+        Select Case Razeni
+            Case CoreOld.enums_CntrSortType.Default : Poradi = "Val_" & Sloupec
+            Case CoreOld.enums_CntrSortType.ByCode : Poradi = "Val_2"
+            Case Else : Poradi = "isnull(SortIndex,0)"
+        End Select
+        If Smer = CoreOld.enums_CntrSortOrder.Descending Then Poradi &= " DESC"
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(-1, TextPrazdne)
+        Dim cm As New SqlCommand("SELECT ID, Val_" & CInt(Sloupec) & " AS Text FROM a_Ciselnik with (nolock) WHERE CiselnikID=@ID ORDER BY " & Poradi & ", ID", Database.Connection)
+        cm.Parameters.AddWithValue("@ID", IDCiselnik)
+        Dim rd As SqlDataReader = Nothing
         Try
-            cm.Parameters.AddWithValue("@ID", CiselnikID)
-            Dim Polozky As New List(Of KeyValuePair(Of Integer, String))
-            If AddEmpty Then Polozky.Add(New KeyValuePair(Of Integer, String)(-1, EmptyText))
-            Using rd As SqlDataReader = cm.ExecuteReader
-                While rd.Read
-                    Polozky.Add(New KeyValuePair(Of Integer, String)(CInt(rd("ID")), Trim(rd("Text") & "")))
-                End While
-            End Using
-            UI.FillCombo(Cbo, Polozky, SelectedID)
+            rd = cm.ExecuteReader
+            While rd.Read
+                Cbo.Items.Add(CInt(rd("ID")), Trim(rd("Text") & ""))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Cbo.Value = IDVybrana
+    End Sub
+
+    ''' <summary>
+    ''' ID prvni polozky ciselniku IDCiselnik, jejiz Val_Sloupec odpovida Text podle Metoda; -1,
+    ''' kdyz zadna neni.
+    ''' </summary>
+    Public Shared Function FindItem(ByVal IDCiselnik As Integer, ByVal Text As String, ByVal Metoda As Enums.MetodaHledani, Optional ByVal Sloupec As Integer = 1) As Integer
+        Dim Vzor As String
+        Select Case Metoda
+            Case Enums.MetodaHledani.Presne : Vzor = Text
+            Case Enums.MetodaHledani.Zacina : Vzor = Text & "%"
+            Case Enums.MetodaHledani.Konci : Vzor = "%" & Text
+            Case Else : Vzor = "%" & Text & "%"
+        End Select
+        Dim cm As New SqlCommand("SELECT min(ID) FROM a_Ciselnik with (nolock) WHERE CiselnikID=@ID AND Val_" & CInt(Sloupec) & " LIKE @Vzor", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDCiselnik)
+            cm.Parameters.AddWithValue("@Vzor", Vzor)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
         Finally
             Database.Close(cm)
         End Try
-    End Sub
+    End Function
 
 End Class
 End Namespace

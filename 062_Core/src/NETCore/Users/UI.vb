@@ -29,17 +29,16 @@ Public Class UI
     End Function
 
     ''' <summary>
-    ''' Naplni seznam osobami daneho druhu (GetList) se jmeny; s PrazdnaPolozka je prvni polozka -1.
-    ''' Vybere Selected, jinak prvni polozku.
+    ''' Naplni combo osobami daneho druhu (hodnota ID, text jmeno) podle GetList a vybere IDVybrany. S
+    ''' PrazdnaPolozka je na zacatku polozka -1.
     ''' </summary>
-    Public Shared Sub FillListOfUsers(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer, ByVal Typ As Enums.UserTypes, ByVal PrazdnaPolozka As Boolean, ByVal VcetneArchivovanych As Boolean, ByVal VcetneSkrytych As Boolean)
+    Public Shared Sub FillListOfUsers(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDVybrany As Integer, ByVal Typ As Enums.UserTypes, ByVal VcetneArchivovanych As Boolean, ByVal VcetneSkrytych As Boolean, ByVal PrazdnaPolozka As Boolean)
         Cbo.Items.Clear()
         If PrazdnaPolozka Then Cbo.Items.Add(-1, " ")
         For Each ID As Integer In GetList(Typ, VcetneArchivovanych, VcetneSkrytych)
             Cbo.Items.Add(ID, User.JmenoUzivatele(ID, ""))
         Next
-        Cbo.Value = Selected
-        If Cbo.SelectedIndex < 0 AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
+        Cbo.Value = IDVybrany
     End Sub
 
     ''' <summary>

@@ -4,6 +4,8 @@ Namespace IO.Files.Enums
 ''' zadny druh.
 ''' </summary>
 Public Enum AttachDocType
+    ''' <summary>Zadny druh.</summary>
+    Undefined = -1
     ''' <summary>Prilohy smernice; nahled (FORM_SMERNICE) i uprava (Smernice) ctou tytez prilohy.</summary>
     Smernice = 41
     FORM_SMERNICE = Smernice
@@ -13,5 +15,9 @@ Public Enum AttachDocType
     NeprojektovyUkol = 2002
     ''' <summary>Udalost kalendare (PROJECT_Events).</summary>
     ProjectUdalost = 71
+    ''' <summary>Prilohy (fotografie) karty zamestnance.</summary>
+    Zamestnanec = 34
+    ''' <summary>Dokumenty zamestnance (seznam souboru na jeho karte).</summary>
+    ZamProc = 35
 End Enum
 End Namespace

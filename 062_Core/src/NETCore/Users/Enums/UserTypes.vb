@@ -9,5 +9,7 @@ Public Enum UserTypes
     Employee = 2
     ''' <summary>Pracovnici: zamestnanci.</summary>
     Pracovnik = Employee
+    ''' <summary>Vedouci (nadrizene osoby) jsou zamestnanci.</summary>
+    vedouci = Employee
 End Enum
 End Namespace
