@@ -366,6 +366,12 @@ Namespace Infragistics.Win.UltraWinGrid
             Add(b)
             Return b
         End Function
+        ''' <summary>Makes a band of the parent grid this (child) grid's root band, keeping its index.</summary>
+        Friend Sub UseBand(b As UltraGridBand)
+            If List.Count > 0 AndAlso List(0) Is b Then Return
+            List.Clear()
+            List.Add(b)
+        End Sub
         ''' <summary>The band of a child relation, with the child table's columns, made when missing.</summary>
         Friend Sub EnsureChild(rel As DataRelation, parentIndex As Integer)
             Dim b As UltraGridBand
@@ -603,6 +609,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property CellButtonAppearance As New Appearance
         Public Property Style As ColumnStyle
         Public Property ValueList As Object
+        ''' <summary>The editor control of the column's cells (kept; cells are edited as text).</summary>
+        Public Property EditorComponent As Object
         Public Property AllowRowFiltering As DefaultableBoolean
         Public Property AllowGroupBy As DefaultableBoolean
         Public Property CellClickAction As CellClickAction
@@ -860,6 +868,13 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Grid.DisplayLayout.Bands(0)
             End Get
         End Property
+        ''' <summary>The bands below this row: the child grid's rows are those of the current row, so
+        ''' asking for them makes this row current.</summary>
+        Public ReadOnly Property ChildBands As ChildBandsCollection
+            Get
+                Return New ChildBandsCollection(Me)
+            End Get
+        End Property
         Public ReadOnly Property Index As Integer
             Get
                 Return Shown.Index
@@ -902,12 +917,15 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Public ReadOnly Property ParentRow As UltraGridRow
             Get
-                Return Nothing
+                If Grid.ParentGrid Is Nothing Then Return Nothing
+                Return Grid.ParentGrid.ActiveRow
             End Get
         End Property
         Public ReadOnly Property HasChild As Boolean
             Get
-                Return False
+                Dim drv = TryCast(ListObject, DataRowView)
+                If drv Is Nothing OrElse Grid.ChildGrid Is Nothing Then Return False
+                Return drv.Row.Table.ChildRelations.Cast(Of DataRelation).Any(Function(r) drv.Row.GetChildRows(r).Length > 0)
             End Get
         End Property
         Public Property Hidden As Boolean
@@ -1090,7 +1108,8 @@ Namespace Infragistics.Win.UltraWinGrid
             _grid = grid
         End Sub
         Private Function Items() As List(Of UltraGridRow)
-            Dim l = _grid.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) r.Index).Select(Function(r) _grid.RowOf(r)).ToList
+            Dim g = If(_grid.SelectionInChild, _grid.ChildGrid, _grid)
+            Dim l = g.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) r.Index).Select(Function(r) g.RowOf(r)).ToList
             Return l
         End Function
         Default Public ReadOnly Property Item(index As Integer) As UltraGridRow
@@ -1105,6 +1124,7 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Public Sub Clear()
             _grid.ClearSelection()
+            If _grid.ChildGrid IsNot Nothing Then _grid.ChildGrid.ClearSelection()
         End Sub
         Public Sub Add(row As UltraGridRow)
             row.Selected = True
@@ -1119,8 +1139,11 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Items.Cast(Of Object).ToArray
             End Get
         End Property
-        Public Function GetEnumerator() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
-            Return Items.GetEnumerator
+        Public Function GetEnumerator() As RowEnumerator
+            Return New RowEnumerator(Items)
+        End Function
+        Private Function GetEnumerator2() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
+            Return GetEnumerator()
         End Function
         Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
             Return GetEnumerator()
@@ -1309,6 +1332,16 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event PropertyChanged As PropertyChangedEventHandler
 
         Private ReadOnly _rowMap As New Dictionary(Of DataGridViewRow, UltraGridRow)
+        ''' <summary>
+        ''' Band 1 (the first child relation of the bound table) is shown in a grid below this one,
+        ''' master-detail: it holds the child rows of the current row, and its rows, events and
+        ''' selection stand for this grid's band 1 (ParentGrid is this grid).
+        ''' </summary>
+        Friend ChildGrid As UltraGrid
+        Friend ParentGrid As UltraGrid
+        ''' <summary>The selected rows are the child grid's (the last selection was made there).</summary>
+        Friend SelectionInChild As Boolean
+        Private _clearing As Boolean
         Private _binding As Boolean
         Private _lastActive As UltraGridRow
 
@@ -1361,7 +1394,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 Dim src = MyBase.DataSource
                 If TypeOf src Is DataTable Then Return CType(src, DataTable).DefaultView
                 If TypeOf src Is DataView Then Return CType(src, DataView)
-                If TypeOf src Is DataSet AndAlso MyBase.DataMember <> "" Then Return CType(src, DataSet).Tables(MyBase.DataMember).DefaultView
+                If TypeOf src Is DataSet AndAlso MyBase.DataMember <> "" AndAlso CType(src, DataSet).Tables.Contains(MyBase.DataMember) Then Return CType(src, DataSet).Tables(MyBase.DataMember).DefaultView
                 Return Nothing
             End Get
         End Property
@@ -1436,6 +1469,40 @@ Namespace Infragistics.Win.UltraWinGrid
             For Each r In Rows
                 RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, False))
             Next
+            BindChild(view)
+        End Sub
+
+        ''' <summary>Shows the first child relation of the bound table in the child grid below.</summary>
+        Private Sub BindChild(view As DataView)
+            If ParentGrid IsNot Nothing OrElse view Is Nothing OrElse view.Table.ChildRelations.Count = 0 Then Return
+            Dim rel = view.Table.ChildRelations(0)
+            If ChildGrid Is Nothing Then
+                ChildGrid = New UltraGrid With {.ParentGrid = Me, .Dock = DockStyle.Bottom, .Height = Math.Max(80, Height \ 2)}
+                ChildGrid.SelectionMode = SelectionMode : ChildGrid.MultiSelect = MultiSelect
+                Controls.Add(ChildGrid)
+                AddHandler ChildGrid.InitializeRow, Sub(s, e) RaiseEvent InitializeRow(Me, e)
+                AddHandler ChildGrid.CellChange, Sub(s, e) RaiseEvent CellChange(Me, e)
+                AddHandler ChildGrid.AfterCellUpdate, Sub(s, e) RaiseEvent AfterCellUpdate(Me, e)
+                AddHandler ChildGrid.AfterRowUpdate, Sub(s, e) RaiseEvent AfterRowUpdate(Me, e)
+                AddHandler ChildGrid.DoubleClickRow, Sub(s, e) RaiseEvent DoubleClickRow(Me, e)
+            End If
+            SelectionInChild = False
+            ChildGrid.DisplayLayout.Bands.UseBand(DisplayLayout.Bands(rel.RelationName))
+            ChildGrid.BindingContext = BindingContext
+            ChildGrid.SetDataBinding(MyBase.DataSource, If(MyBase.DataMember = "", "", MyBase.DataMember & ".") & rel.RelationName)
+        End Sub
+
+        ''' <summary>The child grid's selection changed: a selection there replaces this grid's.</summary>
+        Friend Sub ChildSelectionChanged()
+            If ChildGrid.SelectedRows.Count > 0 Then
+                SelectionInChild = True
+                _clearing = True
+                ClearSelection()
+                _clearing = False
+            ElseIf Not SelectionInChild Then
+                Return
+            End If
+            RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs(GetType(UltraGridRow)))
         End Sub
 
         ''' <summary>Raises InitializeRow again for a row (Refresh with FireInitializeRow).</summary>
@@ -1567,6 +1634,15 @@ Namespace Infragistics.Win.UltraWinGrid
             If _binding Then Return
             If e.ListChangedType = ComponentModel.ListChangedType.Reset Then
                 _rowMap.Clear()
+                If ParentGrid IsNot Nothing Then
+                    ' The rows of another parent row: no selection is carried over, each row is initialized.
+                    _clearing = True
+                    ClearSelection()
+                    _clearing = False
+                    For Each r In Rows
+                        RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, False))
+                    Next
+                End If
             ElseIf e.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then
                 For Each r As DataGridViewRow In MyBase.Rows
                     If Not r.IsNewRow AndAlso Not _rowMap.ContainsKey(r) Then RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(RowOf(r), False))
@@ -1584,6 +1660,14 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Protected Overrides Sub OnSelectionChanged(e As EventArgs)
             MyBase.OnSelectionChanged(e)
+            If _clearing Then Return
+            If ParentGrid IsNot Nothing Then ParentGrid.ChildSelectionChanged() : Return
+            If ChildGrid IsNot Nothing AndAlso SelectedRows.Count > 0 Then
+                SelectionInChild = False
+                ChildGrid._clearing = True
+                ChildGrid.ClearSelection()
+                ChildGrid._clearing = False
+            End If
             RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs(GetType(UltraGridRow)))
         End Sub
         Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)

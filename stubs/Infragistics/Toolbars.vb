@@ -704,6 +704,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Property Enabled As Boolean = True
         Public Property FormDisplayStyle As FormDisplayStyle
         Public Property ShowToolTips As Boolean = True
+        Public ReadOnly Property Ribbon As New Ribbon
 
         Public Event ToolClick As EventHandler(Of ToolClickEventArgs)
         Public Event BeforeToolActivate As EventHandler(Of CancelableToolEventArgs)

@@ -21,6 +21,14 @@ Public Module Print
     End Function
 
     ''' <summary>
+    ''' Tisk tiskopisu DocID s vyberem Qry na tiskarnu teto stanice: uloha jde do tiskove fronty
+    ''' (Print) s danou tiskarnou a poctem kopii. Druh vyberu Type urcuje tiskopis sam.
+    ''' </summary>
+    Public Function PrintOnLocal(ByVal DocID As Integer, ByVal Qry As String, ByVal Qry2 As String, ByVal Qry3 As String, ByVal Qry4 As String, ByVal Qry5 As String, ByVal Printer As String, ByVal Copies As Integer, ByVal Type As QryType, ByVal DocName As String) As Boolean
+        Return Print(DocID, DocName, Qry, Qry2, Qry3, Qry4, Qry5, "", Printer, Copies)
+    End Function
+
+    ''' <summary>
     ''' Nahled sestavy ukazuje prohlizec tiskovych sestav, ktery v teto instalaci neni.
     ''' </summary>
     Public Sub NahledTisk(ByVal DocID As Integer, ByVal Qry As String, Optional ByVal Qry2 As String = "", Optional ByVal Qry3 As String = "", Optional ByVal Qry4 As String = "", Optional ByVal Qry5 As String = "", Optional ByVal Printer As String = "", Optional ByVal Type As QryType = QryType.Report, Optional ByVal DocName As String = "")

@@ -29,6 +29,19 @@ Public Class UI
     End Function
 
     ''' <summary>
+    ''' Naplni combo osobami druhu Typ (GetList; hodnota ID, text jmeno) a vybere IDVybrane. S
+    ''' PrazdnaPolozka je na zacatku polozka s hodnotou -1 a prazdnym textem.
+    ''' </summary>
+    Public Shared Sub FillListOfUsers(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDVybrane As Integer, ByVal Typ As Enums.UserTypes, ByVal VcetneArchivovanych As Boolean, ByVal VcetneSkrytych As Boolean, ByVal PrazdnaPolozka As Boolean)
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(-1, "")
+        For Each ID As Integer In GetList(Typ, VcetneArchivovanych, VcetneSkrytych)
+            Cbo.Items.Add(ID, User.JmenoUzivatele(ID, ""))
+        Next
+        Cbo.Value = IDVybrane
+    End Sub
+
+    ''' <summary>
     ''' Zepta se prihlaseneho uzivatele na heslo; True, kdyz zadane heslo souhlasi s jeho uctem
     ''' (UZIVATELE_Ucty.Heslo).
     ''' </summary>

@@ -5,5 +5,11 @@ Namespace NETCore.Users.Enums
 Public Enum UserTypes
     ''' <summary>Zamestnanci (UZIVATELE.Je_Zamestnanec).</summary>
     Employee = 2
+    ''' <summary>Zamestnanci, jako Employee.</summary>
+    Zamestnanec = 2
+    ''' <summary>Obchodnici (obchodni zastupci): vsechny osoby.</summary>
+    Obchodnik = 3
+    ''' <summary>Obchodnici, jako Obchodnik.</summary>
+    Salesman = 3
 End Enum
 End Namespace

@@ -1,0 +1,77 @@
+' Stand-in for Infragistics.Win.UltraWinGrid's child bands of a row (UltraGridRow.ChildBands) and
+' the row enumerator of a selection, written from what the project's files call. The rows of band
+' 1 are those that the grid's child grid shows for the current row (Grid.vb, BindChild).
+Namespace Infragistics.Win.UltraWinGrid
+
+    ''' <summary>The child bands of a row; (0) is the band of the first child relation.</summary>
+    Public Class ChildBandsCollection
+        Private ReadOnly _row As UltraGridRow
+        Friend Sub New(row As UltraGridRow)
+            _row = row
+        End Sub
+        Default Public ReadOnly Property Item(index As Object) As UltraGridChildBand
+            Get
+                Return New UltraGridChildBand(_row)
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                Return If(_row.Grid.ChildGrid Is Nothing, 0, 1)
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>A child band of one row: the band and the row's child rows.</summary>
+    Public Class UltraGridChildBand
+        Private ReadOnly _row As UltraGridRow
+        Friend Sub New(row As UltraGridRow)
+            _row = row
+        End Sub
+        Public ReadOnly Property Band As UltraGridBand
+            Get
+                Return _row.Grid.ChildGrid.DisplayLayout.Bands(0)
+            End Get
+        End Property
+        Public ReadOnly Property Rows As RowsCollection
+            Get
+                Dim child = _row.Grid.ChildGrid
+                If _row.Grid.ActiveRow IsNot _row Then _row.Activate()
+                Return child.Rows
+            End Get
+        End Property
+        Public ReadOnly Property ParentRow As UltraGridRow
+            Get
+                Return _row
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>Walks a list of rows (Selected.Rows.GetEnumerator).</summary>
+    Public Class RowEnumerator
+        Implements IEnumerator(Of UltraGridRow)
+        Private ReadOnly _rows As List(Of UltraGridRow)
+        Private _index As Integer = -1
+        Friend Sub New(rows As List(Of UltraGridRow))
+            _rows = rows
+        End Sub
+        Public ReadOnly Property Current As UltraGridRow Implements IEnumerator(Of UltraGridRow).Current
+            Get
+                Return _rows(_index)
+            End Get
+        End Property
+        Private ReadOnly Property CurrentObject As Object Implements IEnumerator.Current
+            Get
+                Return Current
+            End Get
+        End Property
+        Public Function MoveNext() As Boolean Implements IEnumerator.MoveNext
+            _index += 1
+            Return _index < _rows.Count
+        End Function
+        Public Sub Reset() Implements IEnumerator.Reset
+            _index = -1
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+    End Class
+End Namespace
