@@ -868,8 +868,8 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Grid.DisplayLayout.Bands(0)
             End Get
         End Property
-        ''' <summary>The bands below this row: the child grid's rows are those of the current row, so
-        ''' asking for them makes this row current.</summary>
+        ''' <summary>The bands below this row: asking for their rows shows this row's children in the
+        ''' child grid.</summary>
         Public ReadOnly Property ChildBands As ChildBandsCollection
             Get
                 Return New ChildBandsCollection(Me)
@@ -918,7 +918,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property ParentRow As UltraGridRow
             Get
                 If Grid.ParentGrid Is Nothing Then Return Nothing
-                Return Grid.ParentGrid.ActiveRow
+                Return Grid.ParentGrid.ChildOf
             End Get
         End Property
         Public ReadOnly Property HasChild As Boolean
@@ -1333,12 +1333,15 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Private ReadOnly _rowMap As New Dictionary(Of DataGridViewRow, UltraGridRow)
         ''' <summary>
-        ''' Band 1 (the first child relation of the bound table) is shown in a grid below this one,
-        ''' master-detail: it holds the child rows of the current row, and its rows, events and
+        ''' Band 1 (the first child relation of the bound table) is shown in a grid below this one:
+        ''' it holds the child rows of one row (ChildOf, the current row), and its rows, events and
         ''' selection stand for this grid's band 1 (ParentGrid is this grid).
         ''' </summary>
         Friend ChildGrid As UltraGrid
         Friend ParentGrid As UltraGrid
+        Friend ChildOf As UltraGridRow
+        Private _childOfData As DataRow
+        Private _childRelation As DataRelation
         ''' <summary>The selected rows are the child grid's (the last selection was made there).</summary>
         Friend SelectionInChild As Boolean
         Private _clearing As Boolean
@@ -1487,10 +1490,58 @@ Namespace Infragistics.Win.UltraWinGrid
                 AddHandler ChildGrid.DoubleClickRow, Sub(s, e) RaiseEvent DoubleClickRow(Me, e)
             End If
             SelectionInChild = False
+            _childRelation = rel
             ChildGrid.DisplayLayout.Bands.UseBand(DisplayLayout.Bands(rel.RelationName))
-            ChildGrid.BindingContext = BindingContext
-            ChildGrid.SetDataBinding(MyBase.DataSource, If(MyBase.DataMember = "", "", MyBase.DataMember & ".") & rel.RelationName)
+            ChildOf = Nothing : _childOfData = Nothing
+            ShowChildRows(ActiveRow)
         End Sub
+
+        ''' <summary>Shows the child rows of Row (none for Nothing) in the child grid.</summary>
+        Friend Sub ShowChildRows(Row As UltraGridRow)
+            If ChildGrid Is Nothing OrElse _childRelation Is Nothing Then Return
+            Dim drv = If(Row Is Nothing, Nothing, TryCast(Row.ListObject, DataRowView))
+            If drv Is Nothing Then
+                ' At binding (before the row is bound): the row of the current position.
+                Dim cm = TryCast(BindingContext?(MyBase.DataSource, MyBase.DataMember), CurrencyManager)
+                If cm IsNot Nothing AndAlso cm.Position >= 0 AndAlso cm.Position < cm.Count Then drv = TryCast(cm.Current, DataRowView)
+                ' Not positioned yet: the first row, which the grid makes current.
+                If drv Is Nothing AndAlso BoundView IsNot Nothing AndAlso BoundView.Count > 0 Then drv = BoundView(0)
+            End If
+            ' While the grid is bound anew, rows of the new list come before BindChild takes its relation.
+            If drv IsNot Nothing AndAlso drv.Row.Table IsNot _childRelation.ParentTable Then Return
+            ChildOf = Row
+            If drv IsNot Nothing AndAlso _childOfData Is drv.Row Then Return
+            _childOfData = If(drv Is Nothing, Nothing, drv.Row)
+            Dim v As New DataView(_childRelation.ChildTable, ChildFilter(drv), "", DataViewRowState.CurrentRows)
+            SelectionInChild = False
+            ChildGrid._clearing = True
+            Try
+                ChildGrid.SetDataBinding(v, "")
+                ChildGrid.ClearSelection()
+            Finally
+                ChildGrid._clearing = False
+            End Try
+        End Sub
+
+        ''' <summary>The filter of the child table's rows that belong to the parent row (none for Nothing).</summary>
+        Private Function ChildFilter(drv As DataRowView) As String
+            If drv Is Nothing Then Return "1=0"
+            Dim Parts As New List(Of String)
+            For i = 0 To _childRelation.ChildColumns.Length - 1
+                Dim v = drv.Row(_childRelation.ParentColumns(i))
+                Dim c = "[" & _childRelation.ChildColumns(i).ColumnName.Replace("]", "\]") & "]"
+                If IsDBNull(v) Then
+                    Parts.Add(c & " IS NULL")
+                ElseIf TypeOf v Is String OrElse TypeOf v Is Guid Then
+                    Parts.Add(c & " = '" & v.ToString.Replace("'", "''") & "'")
+                ElseIf TypeOf v Is Date Then
+                    Parts.Add(c & " = #" & CDate(v).ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "#")
+                Else
+                    Parts.Add(c & " = " & Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))
+                End If
+            Next
+            Return String.Join(" AND ", Parts)
+        End Function
 
         ''' <summary>The child grid's selection changed: a selection there replaces this grid's.</summary>
         Friend Sub ChildSelectionChanged()
@@ -1634,15 +1685,6 @@ Namespace Infragistics.Win.UltraWinGrid
             If _binding Then Return
             If e.ListChangedType = ComponentModel.ListChangedType.Reset Then
                 _rowMap.Clear()
-                If ParentGrid IsNot Nothing Then
-                    ' The rows of another parent row: no selection is carried over, each row is initialized.
-                    _clearing = True
-                    ClearSelection()
-                    _clearing = False
-                    For Each r In Rows
-                        RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, False))
-                    Next
-                End If
             ElseIf e.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then
                 For Each r As DataGridViewRow In MyBase.Rows
                     If Not r.IsNewRow AndAlso Not _rowMap.ContainsKey(r) Then RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(RowOf(r), False))
@@ -1651,6 +1693,7 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)
             MyBase.OnCurrentCellChanged(e)
+            If ChildGrid IsNot Nothing AndAlso ActiveRow IsNot Nothing Then ShowChildRows(ActiveRow)
             Dim r = ActiveRow
             If r IsNot _lastActive Then
                 _lastActive = r

@@ -1,6 +1,6 @@
 ' Stand-in for Infragistics.Win.UltraWinGrid's child bands of a row (UltraGridRow.ChildBands) and
 ' the row enumerator of a selection, written from what the project's files call. The rows of band
-' 1 are those that the grid's child grid shows for the current row (Grid.vb, BindChild).
+' 1 are those that the grid's child grid shows for one row (Grid.vb, ShowChildRows).
 Namespace Infragistics.Win.UltraWinGrid
 
     ''' <summary>The child bands of a row; (0) is the band of the first child relation.</summary>
@@ -34,9 +34,8 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Public ReadOnly Property Rows As RowsCollection
             Get
-                Dim child = _row.Grid.ChildGrid
-                If _row.Grid.ActiveRow IsNot _row Then _row.Activate()
-                Return child.Rows
+                _row.Grid.ShowChildRows(_row)
+                Return _row.Grid.ChildGrid.Rows
             End Get
         End Property
         Public ReadOnly Property ParentRow As UltraGridRow

@@ -58,7 +58,13 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' <summary>Radio buttons for the items; Value is the checked item's DataValue.</summary>
     Public Class UltraOptionSet
         Inherits Panel
+        Implements System.ComponentModel.ISupportInitialize
         Private _syncing As Boolean
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Event ValueChanged As EventHandler
         Public Sub New()
             AddHandler Items.CollectionChanged, Sub() ShowItems()
