@@ -1388,7 +1388,15 @@ Namespace Infragistics.Win.UltraWinGrid
             Return u
         End Function
         Friend Function ColumnOf(c As DataGridViewColumn) As UltraGridColumn
-            Return DisplayLayout.Bands(0).Columns.FirstOrDefault(Function(x) x.Shown Is c)
+            Dim Cols = DisplayLayout.Bands(0).Columns
+            Dim col = Cols.FirstOrDefault(Function(x) x.Shown Is c)
+            If col Is Nothing AndAlso c IsNot Nothing AndAlso c.DataPropertyName <> "" AndAlso Cols.Exists(c.DataPropertyName) Then
+                ' The grid made its columns anew (a child grid's list changed): the band's column takes the new one.
+                col = Cols(c.DataPropertyName)
+                col.Shown = c
+                col.Apply()
+            End If
+            Return col
         End Function
 
         ''' <summary>The view the grid shows, for sorting and filtering.</summary>
