@@ -66,6 +66,10 @@ Public Class MzdyTests
             Action()
             Tick.Stop()
         End Using
+        ' The screens leave their dialogs to the finalizer, which under Mono lays them out again.
+        For Each f In Seen
+            f.Dispose()
+        Next
         Return Titles
     End Function
 
@@ -99,6 +103,30 @@ Public Class MzdyTests
             Dim R = RowOf(Find(Of UltraGrid)(Ctl, "grd").Rows, "Castka", 1234567.0)
             Assert.Equal("001-Centrála", R.Cells("Stredisko").Value)
             Assert.Equal("Správce Admin", R.Cells("Zadal").Value)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A second plan for the same centre and month is refused with a message; cancelling the dialog
+    ''' then removes the row made for it.
+    ''' </summary>
+    <Fact>
+    Public Sub MZDY_PLAN_ASecondPlanForTheMonthIsRefused()
+        Value("INSERT INTO BI_MonthPlan (Year, Month, PlanValue, ID_Stredisko) VALUES (2031, 5, 1234567, 1)")
+        Using F As New frmNastaveniPlanu
+            F.Show()
+            Application.DoEvents()
+            Dim Shown = WithDialogs(Sub() Click(Find(Of ctlMonthPlan)(F, "CtlMonthPlan1"), "Nová"),
+                                    Sub(D)
+                                        Find(Of UltraComboEditor)(D, "cboStredisko").Value = 1
+                                        Find(Of UltraNumericEditor)(D, "nmRok").Value = 2031
+                                        Find(Of UltraNumericEditor)(D, "nmMesic").Value = 5
+                                        Find(Of UltraNumericEditor)(D, "nmCastka").Value = 1234567
+                                        Find(Of Button)(D, "BtnOK").PerformClick()
+                                        Find(Of Button)(D, "BtnStorno").PerformClick()
+                                    End Sub)
+            Assert.Equal(2, Shown.Count)
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM BI_MonthPlan WHERE Year=2031 AND Month=5")))
         End Using
     End Sub
 
