@@ -14,12 +14,12 @@ Public Class Salary
     ''' priplatky (+) a srazky (-), jejichz obdobi vyplaty mesic zahrnuje; s PomerovatDny se castka
     ''' pomeri dny trvani pomeru v mesici (PomerovanoDny=1);
     ''' hodnoceni nadrizenym: castka hodnoceni skupiny (Hodnoceni_Castka) krat procenta vysledku.
-    ''' Hruby plat je zakladni plat a soucet slozek.
+    ''' Hruby plat je zakladni plat a soucet slozek. Slozky osoby (odmeny, pokuty, priplatky, srazky)
+    ''' jdou k jejimu prvnimu pomeru, hodnoceni ke svemu pomeru.
     ''' </summary>
     Public Shared Sub NavrhnoutVyplatu(ByVal Rok As Integer, ByVal Mesic As Integer)
         Dim Od As Date = DateSerial(Rok, Mesic, 1)
         Dim [Do] As Date = Od.AddMonths(1).AddDays(-1)
-        Dim Obdobi As Integer = Rok * 100 + Mesic
 
         Dim Navrh As DataTable = Tabulka("SELECT ID, isnull(Uzamceno,0) AS Uzamceno FROM MZDY_Navrhy WHERE Rok=@Rok AND Mesic=@Mesic", "@Rok", Rok, "@Mesic", Mesic)
         Dim IDNavrh As Integer
@@ -38,6 +38,8 @@ Public Class Salary
 
         Dim Pomery As DataTable = Tabulka("SELECT ID, ID_Zamestnanec, isnull(ZakladniPlat,0) AS ZakladniPlat, Vznik, RozvazaniDen FROM PERSONALISTIKA_PracovniPomer " &
                                           "WHERE Aktivni=1 AND Vznik <= @Do AND (RozvazaniDen IS NULL OR RozvazaniDen >= @Od) ORDER BY ID", "@Do", [Do], "@Od", Od)
+        ' Odmeny, pokuty, priplatky a srazky patri osobe: jdou k jejimu prvnimu pomeru.
+        Dim Osoby As New HashSet(Of Integer)
         For Each Pomer As DataRow In Pomery.Rows
             Dim IDPomer As Integer = CInt(Pomer("ID"))
             Dim IDOsoba As Integer = CInt(Pomer("ID_Zamestnanec"))
@@ -51,31 +53,7 @@ Public Class Salary
             Dim IDPolozka As Integer = CInt(Hodnota("INSERT INTO MZDY_Navrhy_Polozky (ID_Navrh, ID_Osoba, ID_PracovniPomer, ZakladniPlat, HrubyPlat) VALUES (@ID_Navrh, @ID_Osoba, @ID_PracovniPomer, @ZakladniPlat, @ZakladniPlat); SELECT SCOPE_IDENTITY()",
                                                 "@ID_Navrh", IDNavrh, "@ID_Osoba", IDOsoba, "@ID_PracovniPomer", IDPomer, "@ZakladniPlat", ZakladniPlat))
             Dim Soucet As Double = 0
-
-            For Each r As DataRow In Tabulka("SELECT OP.ID_Typ, OP.Popis, isnull(OP.Castka,0) AS Castka, Druh.Val_1 AS Druh FROM MZDY_OdmenyPokuty OP LEFT JOIN a_Ciselnik Druh ON Druh.ID=OP.ID_Druh " &
-                                             "WHERE OP.ID_Osoba=@ID_Osoba AND OP.Vyplata_Rok=@Rok AND OP.Vyplata_Mesic=@Mesic ORDER BY OP.ID", "@ID_Osoba", IDOsoba, "@Rok", Rok, "@Mesic", Mesic).Rows
-                Dim Odmena As Boolean = Val(r("ID_Typ") & "") = 1
-                Dim Castka As Double = If(Odmena, 1, -1) * CDbl(r("Castka"))
-                Soucet += Castka
-                Detail(IDPolozka, False, Nazev(If(Odmena, "Odměna", "Pokuta"), r("Druh") & ""), r("Popis") & "", "", Castka)
-            Next
-
-            For Each r As DataRow In Tabulka("SELECT PS.ID_Typ, PS.Popis, isnull(PS.Castka,0) AS Castka, isnull(PS.PomerovatDny,0) AS PomerovatDny, PS.Prvni_Vyplata_Mesic, PS.Prvni_Vyplata_Rok, " &
-                                             "PS.Posledni_Vyplata_Mesic, PS.Posledni_Vyplata_Rok, isnull(PS.DobaNeurcita,0) AS DobaNeurcita, Druh.Val_1 AS Druh " &
-                                             "FROM MZDY_PriplatkySrazky PS LEFT JOIN a_Ciselnik Druh ON Druh.ID=PS.ID_Druh " &
-                                             "WHERE PS.ID_Osoba=@ID_Osoba AND PS.Prvni_Vyplata_Rok*100+PS.Prvni_Vyplata_Mesic <= @Obdobi " &
-                                             "AND (PS.DobaNeurcita=1 OR PS.Posledni_Vyplata_Rok*100+PS.Posledni_Vyplata_Mesic >= @Obdobi) ORDER BY PS.ID", "@ID_Osoba", IDOsoba, "@Obdobi", Obdobi).Rows
-                Dim Priplatek As Boolean = Val(r("ID_Typ") & "") = 2
-                Dim Pomerovat As Boolean = Val(r("PomerovatDny") & "") = 1
-                Dim Castka As Double = If(Priplatek, 1, -1) * CDbl(r("Castka"))
-                Dim Podminky As String = "Od " & r("Prvni_Vyplata_Mesic") & "/" & r("Prvni_Vyplata_Rok") & If(Val(r("DobaNeurcita") & "") = 1, "", " do " & r("Posledni_Vyplata_Mesic") & "/" & r("Posledni_Vyplata_Rok"))
-                If Pomerovat Then
-                    Castka = Math.Round(Castka * Dny / DnuMesice, 2)
-                    Podminky &= ", poměrováno dny " & Dny & "/" & DnuMesice
-                End If
-                Soucet += Castka
-                Detail(IDPolozka, Pomerovat, Nazev(If(Priplatek, "Příplatek", "Srážka"), r("Druh") & ""), r("Popis") & "", Podminky, Castka)
-            Next
+            If Osoby.Add(IDOsoba) Then SlozkyOsoby(IDPolozka, IDOsoba, Rok, Mesic, Dny, DnuMesice, Soucet)
 
             For Each r As DataRow In Tabulka("SELECT V.Hodnoceni, isnull(S.Hodnoceni_Castka,0) AS Hodnoceni_Castka FROM MZDY_Hodnoceni_Vysledky V " &
                                              "JOIN PERSONALISTIKA_PracovniPomer P ON P.ID=V.ID_PracPomer LEFT JOIN MZDY_CIS_Skupiny S ON S.ID=P.ID_MzdovaSkupina " &
@@ -87,6 +65,38 @@ Public Class Salary
             Next
 
             Prikaz("UPDATE MZDY_Navrhy_Polozky SET HrubyPlat=@HrubyPlat WHERE ID=@ID", "@HrubyPlat", ZakladniPlat + Soucet, "@ID", IDPolozka)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Slozky osoby za mesic k polozce: odmeny a pokuty, priplatky a srazky (s PomerovatDny
+    ''' pomerene Dny/DnuMesice). Pricte je k Soucet.
+    ''' </summary>
+    Private Shared Sub SlozkyOsoby(ByVal IDPolozka As Integer, ByVal IDOsoba As Integer, ByVal Rok As Integer, ByVal Mesic As Integer, ByVal Dny As Integer, ByVal DnuMesice As Integer, ByRef Soucet As Double)
+        Dim Obdobi As Integer = Rok * 100 + Mesic
+        For Each r As DataRow In Tabulka("SELECT OP.ID_Typ, OP.Popis, isnull(OP.Castka,0) AS Castka, Druh.Val_1 AS Druh FROM MZDY_OdmenyPokuty OP LEFT JOIN a_Ciselnik Druh ON Druh.ID=OP.ID_Druh " &
+                                         "WHERE OP.ID_Osoba=@ID_Osoba AND OP.Vyplata_Rok=@Rok AND OP.Vyplata_Mesic=@Mesic ORDER BY OP.ID", "@ID_Osoba", IDOsoba, "@Rok", Rok, "@Mesic", Mesic).Rows
+            Dim Odmena As Boolean = Val(r("ID_Typ") & "") = 1
+            Dim Castka As Double = If(Odmena, 1, -1) * CDbl(r("Castka"))
+            Soucet += Castka
+            Detail(IDPolozka, False, Nazev(If(Odmena, "Odměna", "Pokuta"), r("Druh") & ""), r("Popis") & "", "", Castka)
+        Next
+
+        For Each r As DataRow In Tabulka("SELECT PS.ID_Typ, PS.Popis, isnull(PS.Castka,0) AS Castka, isnull(PS.PomerovatDny,0) AS PomerovatDny, PS.Prvni_Vyplata_Mesic, PS.Prvni_Vyplata_Rok, " &
+                                         "PS.Posledni_Vyplata_Mesic, PS.Posledni_Vyplata_Rok, isnull(PS.DobaNeurcita,0) AS DobaNeurcita, Druh.Val_1 AS Druh " &
+                                         "FROM MZDY_PriplatkySrazky PS LEFT JOIN a_Ciselnik Druh ON Druh.ID=PS.ID_Druh " &
+                                         "WHERE PS.ID_Osoba=@ID_Osoba AND PS.Prvni_Vyplata_Rok*100+PS.Prvni_Vyplata_Mesic <= @Obdobi " &
+                                         "AND (PS.DobaNeurcita=1 OR PS.Posledni_Vyplata_Rok*100+PS.Posledni_Vyplata_Mesic >= @Obdobi) ORDER BY PS.ID", "@ID_Osoba", IDOsoba, "@Obdobi", Obdobi).Rows
+            Dim Priplatek As Boolean = Val(r("ID_Typ") & "") = 2
+            Dim Pomerovat As Boolean = Val(r("PomerovatDny") & "") = 1
+            Dim Castka As Double = If(Priplatek, 1, -1) * CDbl(r("Castka"))
+            Dim Podminky As String = "Od " & r("Prvni_Vyplata_Mesic") & "/" & r("Prvni_Vyplata_Rok") & If(Val(r("DobaNeurcita") & "") = 1, "", " do " & r("Posledni_Vyplata_Mesic") & "/" & r("Posledni_Vyplata_Rok"))
+            If Pomerovat Then
+                Castka = Math.Round(Castka * Dny / DnuMesice, 2)
+                Podminky &= ", poměrováno dny " & Dny & "/" & DnuMesice
+            End If
+            Soucet += Castka
+            Detail(IDPolozka, Pomerovat, Nazev(If(Priplatek, "Příplatek", "Srážka"), r("Druh") & ""), r("Popis") & "", Podminky, Castka)
         Next
     End Sub
 
