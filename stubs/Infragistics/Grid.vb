@@ -580,6 +580,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property DefaultCellValue As String
         Public Property LockedWidth As Boolean
         Public Property ProportionalResize As Boolean
+        ''' <summary>The control that edits the column's cells (kept; cells edit in the grid's own editor).</summary>
+        Public Property EditorComponent As Object
         Public Sub New(key As String)
             Me.Key = key
             Header = New ColumnHeader With {.Column_ = Me}
@@ -609,8 +611,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property CellButtonAppearance As New Appearance
         Public Property Style As ColumnStyle
         Public Property ValueList As Object
-        ''' <summary>The editor control of the column's cells (kept; cells are edited as text).</summary>
-        Public Property EditorComponent As Object
         Public Property AllowRowFiltering As DefaultableBoolean
         Public Property AllowGroupBy As DefaultableBoolean
         Public Property CellClickAction As CellClickAction

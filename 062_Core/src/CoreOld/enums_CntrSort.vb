@@ -6,4 +6,11 @@ Partial Public Class CoreOld
     Public Enum enums_CntrSortType
         _NA = -1
     End Enum
+
+    ''' <summary>
+    ''' Smer razeni polozek ciselniku (NETCore.Ciselniky.Ciselnik.FillList).
+    ''' </summary>
+    Public Enum enums_CntrSortOrder
+        Ascending = 1
+    End Enum
 End Class
