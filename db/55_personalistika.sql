@@ -75,13 +75,6 @@ CREATE TABLE ORGANIZACNISTRUKTURA_Funkce (
 )
 GO
 
--- Salary groups (Core Salaries.UI, Setting.UI section SallaryGroups).
-CREATE TABLE MZDY_MzdoveSkupiny (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    Nazev nvarchar(100) NULL
-)
-GO
-
 -- Holidays of a year (Yearbook, Svatky.Fncs, frm_Svatek_Edit).
 CREATE TABLE KALENDAR_Svatky (
     ID int PRIMARY KEY,

@@ -31,18 +31,6 @@ CREATE TABLE SKLAD_CIS_ProduktoveSkupiny (
 )
 GO
 
--- Month plans of the centres (BI_REPORT, frmBIReport; 056 edits them).
-CREATE TABLE BI_MonthPlan (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Stredisko int NULL,
-    [Year] int NULL,
-    [Month] int NULL,
-    PlanValue decimal(18, 2) NULL,
-    PlanProfit decimal(18, 2) NULL,
-    PlanServices decimal(18, 2) NULL
-)
-GO
-
 -- Import sessions (NETCore.Import.ImportSessions; Importy_Prehled, frmPrehledImportu).
 CREATE TABLE IMPORT_Sessions (
     ID int IDENTITY(1,1) PRIMARY KEY,
@@ -85,6 +73,3 @@ CREATE TABLE PERSONALISTIKA_VykazPrace_Detaily_Print (
 )
 GO
 
--- The staff tree of the attendance overview by employee (060 FrmDochazkaPrehledDleZamestnance).
-ALTER TABLE UZIVATELE ADD ID_Stredisko int NULL, ID_Parent int NULL, Expanded int NULL, ID_Level int NULL
-GO

@@ -373,6 +373,12 @@ Namespace Infragistics.Win.UltraWinGrid
             Add(b)
             Return b
         End Function
+        ''' <summary>Makes a band of the parent grid this (child) grid's root band, keeping its index.</summary>
+        Friend Sub UseBand(b As UltraGridBand)
+            If List.Count > 0 AndAlso List(0) Is b Then Return
+            List.Clear()
+            List.Add(b)
+        End Sub
         ''' <summary>The band of a child relation, with the child table's columns, made when missing.</summary>
         Friend Sub EnsureChild(rel As DataRelation, parentIndex As Integer)
             Dim b As UltraGridBand
@@ -884,6 +890,13 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Grid.DisplayLayout.Bands(0)
             End Get
         End Property
+        ''' <summary>The bands below this row: asking for their rows shows this row's children in the
+        ''' child grid.</summary>
+        Public ReadOnly Property ChildBands As ChildBandsCollection
+            Get
+                Return New ChildBandsCollection(Me)
+            End Get
+        End Property
         Public ReadOnly Property Index As Integer
             Get
                 Return Shown.Index
@@ -939,12 +952,15 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Public ReadOnly Property ParentRow As UltraGridRow
             Get
-                Return Nothing
+                If Grid.ParentGrid Is Nothing Then Return Nothing
+                Return Grid.ParentGrid.ChildOf
             End Get
         End Property
         Public ReadOnly Property HasChild As Boolean
             Get
-                Return False
+                Dim drv = TryCast(ListObject, DataRowView)
+                If drv Is Nothing OrElse Grid.ChildGrid Is Nothing Then Return False
+                Return drv.Row.Table.ChildRelations.Cast(Of DataRelation).Any(Function(r) drv.Row.GetChildRows(r).Length > 0)
             End Get
         End Property
         Public Property Hidden As Boolean
@@ -1150,7 +1166,8 @@ Namespace Infragistics.Win.UltraWinGrid
             _grid = grid
         End Sub
         Private Function Items() As List(Of UltraGridRow)
-            Dim l = _grid.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) r.Index).Select(Function(r) _grid.RowOf(r)).ToList
+            Dim g = If(_grid.SelectionInChild, _grid.ChildGrid, _grid)
+            Dim l = g.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) r.Index).Select(Function(r) g.RowOf(r)).ToList
             Return l
         End Function
         Default Public ReadOnly Property Item(index As Integer) As UltraGridRow
@@ -1165,6 +1182,7 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Public Sub Clear()
             _grid.ClearSelection()
+            If _grid.ChildGrid IsNot Nothing Then _grid.ChildGrid.ClearSelection()
         End Sub
         Public Sub Add(row As UltraGridRow)
             row.Selected = True
@@ -1179,8 +1197,11 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Items.Cast(Of Object).ToArray
             End Get
         End Property
-        Public Function GetEnumerator() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
-            Return Items.GetEnumerator
+        Public Function GetEnumerator() As RowEnumerator
+            Return New RowEnumerator(Items)
+        End Function
+        Private Function GetEnumerator2() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
+            Return GetEnumerator()
         End Function
         Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
             Return GetEnumerator()
@@ -1386,6 +1407,19 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event MouseEnterElement As EventHandler(Of UIElementEventArgs)
 
         Private ReadOnly _rowMap As New Dictionary(Of DataGridViewRow, UltraGridRow)
+        ''' <summary>
+        ''' Band 1 (the first child relation of the bound table) is shown in a grid below this one:
+        ''' it holds the child rows of one row (ChildOf, the current row), and its rows, events and
+        ''' selection stand for this grid's band 1 (ParentGrid is this grid).
+        ''' </summary>
+        Friend ChildGrid As UltraGrid
+        Friend ParentGrid As UltraGrid
+        Friend ChildOf As UltraGridRow
+        Private _childOfData As DataRow
+        Private _childRelation As DataRelation
+        ''' <summary>The selected rows are the child grid's (the last selection was made there).</summary>
+        Friend SelectionInChild As Boolean
+        Private _clearing As Boolean
         Private _binding As Boolean
         Private _lastActive As UltraGridRow
 
@@ -1444,7 +1478,15 @@ Namespace Infragistics.Win.UltraWinGrid
             Return u
         End Function
         Friend Function ColumnOf(c As DataGridViewColumn) As UltraGridColumn
-            Return DisplayLayout.Bands(0).Columns.FirstOrDefault(Function(x) x.Shown Is c)
+            Dim Cols = DisplayLayout.Bands(0).Columns
+            Dim col = Cols.FirstOrDefault(Function(x) x.Shown Is c)
+            If col Is Nothing AndAlso c IsNot Nothing AndAlso c.DataPropertyName <> "" AndAlso Cols.Exists(c.DataPropertyName) Then
+                ' The grid made its columns anew (a child grid's list changed): the band's column takes the new one.
+                col = Cols(c.DataPropertyName)
+                col.Shown = c
+                col.Apply()
+            End If
+            Return col
         End Function
 
         ''' <summary>The view the grid shows, for sorting and filtering.</summary>
@@ -1453,7 +1495,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 Dim src = MyBase.DataSource
                 If TypeOf src Is DataTable Then Return CType(src, DataTable).DefaultView
                 If TypeOf src Is DataView Then Return CType(src, DataView)
-                If TypeOf src Is DataSet AndAlso MyBase.DataMember <> "" Then Return CType(src, DataSet).Tables(MyBase.DataMember).DefaultView
+                If TypeOf src Is DataSet AndAlso MyBase.DataMember <> "" AndAlso CType(src, DataSet).Tables.Contains(MyBase.DataMember) Then Return CType(src, DataSet).Tables(MyBase.DataMember).DefaultView
                 Return Nothing
             End Get
         End Property
@@ -1528,6 +1570,88 @@ Namespace Infragistics.Win.UltraWinGrid
             For Each r In Rows
                 RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, False))
             Next
+            BindChild(view)
+        End Sub
+
+        ''' <summary>Shows the first child relation of the bound table in the child grid below.</summary>
+        Private Sub BindChild(view As DataView)
+            If ParentGrid IsNot Nothing OrElse view Is Nothing OrElse view.Table.ChildRelations.Count = 0 Then Return
+            Dim rel = view.Table.ChildRelations(0)
+            If ChildGrid Is Nothing Then
+                ChildGrid = New UltraGrid With {.ParentGrid = Me, .Dock = DockStyle.Bottom, .Height = Math.Max(80, Height \ 2)}
+                ChildGrid.SelectionMode = SelectionMode : ChildGrid.MultiSelect = MultiSelect
+                Controls.Add(ChildGrid)
+                AddHandler ChildGrid.InitializeRow, Sub(s, e) RaiseEvent InitializeRow(Me, e)
+                AddHandler ChildGrid.CellChange, Sub(s, e) RaiseEvent CellChange(Me, e)
+                AddHandler ChildGrid.AfterCellUpdate, Sub(s, e) RaiseEvent AfterCellUpdate(Me, e)
+                AddHandler ChildGrid.AfterRowUpdate, Sub(s, e) RaiseEvent AfterRowUpdate(Me, e)
+                AddHandler ChildGrid.DoubleClickRow, Sub(s, e) RaiseEvent DoubleClickRow(Me, e)
+            End If
+            SelectionInChild = False
+            _childRelation = rel
+            ChildGrid.DisplayLayout.Bands.UseBand(DisplayLayout.Bands(rel.RelationName))
+            ChildOf = Nothing : _childOfData = Nothing
+            ShowChildRows(ActiveRow)
+        End Sub
+
+        ''' <summary>Shows the child rows of Row (none for Nothing) in the child grid.</summary>
+        Friend Sub ShowChildRows(Row As UltraGridRow)
+            If ChildGrid Is Nothing OrElse _childRelation Is Nothing Then Return
+            Dim drv = If(Row Is Nothing, Nothing, TryCast(Row.ListObject, DataRowView))
+            If drv Is Nothing Then
+                ' At binding (before the row is bound): the row of the current position.
+                Dim cm = TryCast(BindingContext?(MyBase.DataSource, MyBase.DataMember), CurrencyManager)
+                If cm IsNot Nothing AndAlso cm.Position >= 0 AndAlso cm.Position < cm.Count Then drv = TryCast(cm.Current, DataRowView)
+                ' Not positioned yet: the first row, which the grid makes current.
+                If drv Is Nothing AndAlso BoundView IsNot Nothing AndAlso BoundView.Count > 0 Then drv = BoundView(0)
+            End If
+            ' While the grid is bound anew, rows of the new list come before BindChild takes its relation.
+            If drv IsNot Nothing AndAlso drv.Row.Table IsNot _childRelation.ParentTable Then Return
+            ChildOf = Row
+            If drv IsNot Nothing AndAlso _childOfData Is drv.Row Then Return
+            _childOfData = If(drv Is Nothing, Nothing, drv.Row)
+            Dim v As New DataView(_childRelation.ChildTable, ChildFilter(drv), "", DataViewRowState.CurrentRows)
+            SelectionInChild = False
+            ChildGrid._clearing = True
+            Try
+                ChildGrid.SetDataBinding(v, "")
+                ChildGrid.ClearSelection()
+            Finally
+                ChildGrid._clearing = False
+            End Try
+        End Sub
+
+        ''' <summary>The filter of the child table's rows that belong to the parent row (none for Nothing).</summary>
+        Private Function ChildFilter(drv As DataRowView) As String
+            If drv Is Nothing Then Return "1=0"
+            Dim Parts As New List(Of String)
+            For i = 0 To _childRelation.ChildColumns.Length - 1
+                Dim v = drv.Row(_childRelation.ParentColumns(i))
+                Dim c = "[" & _childRelation.ChildColumns(i).ColumnName.Replace("]", "\]") & "]"
+                If IsDBNull(v) Then
+                    Parts.Add(c & " IS NULL")
+                ElseIf TypeOf v Is String OrElse TypeOf v Is Guid Then
+                    Parts.Add(c & " = '" & v.ToString.Replace("'", "''") & "'")
+                ElseIf TypeOf v Is Date Then
+                    Parts.Add(c & " = #" & CDate(v).ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "#")
+                Else
+                    Parts.Add(c & " = " & Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))
+                End If
+            Next
+            Return String.Join(" AND ", Parts)
+        End Function
+
+        ''' <summary>The child grid's selection changed: a selection there replaces this grid's.</summary>
+        Friend Sub ChildSelectionChanged()
+            If ChildGrid.SelectedRows.Count > 0 Then
+                SelectionInChild = True
+                _clearing = True
+                ClearSelection()
+                _clearing = False
+            ElseIf Not SelectionInChild Then
+                Return
+            End If
+            RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs(GetType(UltraGridRow)))
         End Sub
 
         ''' <summary>Raises InitializeRow again for a row (Refresh with FireInitializeRow).</summary>
@@ -1667,6 +1791,7 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)
             MyBase.OnCurrentCellChanged(e)
+            If ChildGrid IsNot Nothing AndAlso ActiveRow IsNot Nothing Then ShowChildRows(ActiveRow)
             Dim r = ActiveRow
             If r IsNot _lastActive Then
                 _lastActive = r
@@ -1676,6 +1801,14 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Protected Overrides Sub OnSelectionChanged(e As EventArgs)
             MyBase.OnSelectionChanged(e)
+            If _clearing Then Return
+            If ParentGrid IsNot Nothing Then ParentGrid.ChildSelectionChanged() : Return
+            If ChildGrid IsNot Nothing AndAlso SelectedRows.Count > 0 Then
+                SelectionInChild = False
+                ChildGrid._clearing = True
+                ChildGrid.ClearSelection()
+                ChildGrid._clearing = False
+            End If
             RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs(GetType(UltraGridRow)))
         End Sub
         Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)

@@ -13,6 +13,7 @@ Partial Public Class CoreOld
         stNone = None
         stText = [Default]
         Text = [Default]
+        _NA = None
     End Enum
 
     ''' <summary>Smer razeni polozek v Ciselnik.FillList.</summary>

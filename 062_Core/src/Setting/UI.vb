@@ -1,18 +1,18 @@
 Namespace Setting
 ''' <summary>
 ''' Okno nastaveni programu otevrene na danem oddilu. Oddil SallaryGroups je seznam mzdovych
-''' skupin (MZDY_MzdoveSkupiny: nazvy), ktery se uklada pri zavreni okna.
+''' skupin (MZDY_CIS_Skupiny: nazvy), ktery se uklada pri zavreni okna.
 ''' </summary>
 Public Class UI
 
     Public Shared Sub ShowSetting(ByVal Section As Enums.SectionList, ByVal Modal As Boolean)
-        Dim da As New SqlDataAdapter("SELECT ID, Nazev FROM MZDY_MzdoveSkupiny ORDER BY Nazev", NETCore.Database.Connection)
-        da.InsertCommand = New SqlCommand("INSERT INTO MZDY_MzdoveSkupiny (Nazev) VALUES (@Nazev)", da.SelectCommand.Connection)
+        Dim da As New SqlDataAdapter("SELECT ID, Nazev FROM MZDY_CIS_Skupiny ORDER BY Nazev", NETCore.Database.Connection)
+        da.InsertCommand = New SqlCommand("INSERT INTO MZDY_CIS_Skupiny (Nazev) VALUES (@Nazev)", da.SelectCommand.Connection)
         da.InsertCommand.Parameters.Add("@Nazev", SqlDbType.NVarChar, 100, "Nazev")
-        da.UpdateCommand = New SqlCommand("UPDATE MZDY_MzdoveSkupiny SET Nazev=@Nazev WHERE ID=@ID", da.SelectCommand.Connection)
+        da.UpdateCommand = New SqlCommand("UPDATE MZDY_CIS_Skupiny SET Nazev=@Nazev WHERE ID=@ID", da.SelectCommand.Connection)
         da.UpdateCommand.Parameters.Add("@Nazev", SqlDbType.NVarChar, 100, "Nazev")
         da.UpdateCommand.Parameters.Add("@ID", SqlDbType.Int, 0, "ID")
-        da.DeleteCommand = New SqlCommand("DELETE FROM MZDY_MzdoveSkupiny WHERE ID=@ID", da.SelectCommand.Connection)
+        da.DeleteCommand = New SqlCommand("DELETE FROM MZDY_CIS_Skupiny WHERE ID=@ID", da.SelectCommand.Connection)
         da.DeleteCommand.Parameters.Add("@ID", SqlDbType.Int, 0, "ID")
         Dim dt As New DataTable
         da.Fill(dt)

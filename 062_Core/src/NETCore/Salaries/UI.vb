@@ -1,6 +1,6 @@
 Namespace NETCore.Salaries
 ''' <summary>
-''' Vyber mzdove skupiny (MZDY_MzdoveSkupiny) v combo boxu.
+''' Vyber mzdove skupiny (MZDY_CIS_Skupiny) v combo boxu.
 ''' </summary>
 Public Class UI
 
@@ -11,7 +11,7 @@ Public Class UI
     Public Shared Sub FillListOfSallaryGroups(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDVybrana As Integer, ByVal IDPrazdne As Integer)
         Cbo.Items.Clear()
         Cbo.Items.Add(IDPrazdne, " ")
-        Dim cm As New SqlCommand("SELECT ID, Nazev FROM MZDY_MzdoveSkupiny ORDER BY Nazev", Database.Connection)
+        Dim cm As New SqlCommand("SELECT ID, Nazev FROM MZDY_CIS_Skupiny ORDER BY Nazev", Database.Connection)
         Dim rd As SqlDataReader = Nothing
         Try
             rd = cm.ExecuteReader

@@ -11,5 +11,11 @@ Public Enum UserTypes
     Pracovnik = Employee
     ''' <summary>Vedouci (nadrizene osoby) jsou zamestnanci.</summary>
     vedouci = Employee
+    ''' <summary>Zamestnanci, jako Employee.</summary>
+    Zamestnanec = 2
+    ''' <summary>Obchodnici (obchodni zastupci): vsechny osoby.</summary>
+    Obchodnik = 3
+    ''' <summary>Obchodnici, jako Obchodnik.</summary>
+    Salesman = 3
 End Enum
 End Namespace
