@@ -155,8 +155,8 @@ Public Class UzivateleTests
     <Fact>
     Public Sub UZIVATELE_PRISTUPY_ShowsThisMonthUntilTheDateFilterIsOpened()
         Dim IDRight = NewRight("Archiv účetnictví", 1)
-        Dim Old = NewAccess(1, IDRight, 1, Today.AddYears(-1))
-        Dim Recent = NewAccess(1, IDRight, 1, Today.AddHours(9))
+        Dim Old = NewAccess(1, IDRight, 1, Date.Today.AddYears(-1))
+        Dim Recent = NewAccess(1, IDRight, 1, Date.Today.AddHours(9))
 
         Using F = Open()
             ' The caption starts on this month.

@@ -881,6 +881,39 @@ Namespace Infragistics.Win.UltraWinProgressBar
         Public Property ShowInTaskbar As Boolean
         Public Property Text2 As String
         Public Shadows Property BorderStyle As UIElementBorderStyle
+        ''' <summary>Every style draws as the Windows Forms continuous bar.</summary>
+        Public Shadows Property Style As ProgressBarStyle
+        ' The range may go below zero (Windows Forms' bar may not): the bar below shows it shifted.
+        Private _Minimum As Integer = 0, _Maximum As Integer = 100, _Value As Integer = 0
+        Public Shadows Property Minimum As Integer
+            Get
+                Return _Minimum
+            End Get
+            Set(value As Integer)
+                _Minimum = value : ShowRange()
+            End Set
+        End Property
+        Public Shadows Property Maximum As Integer
+            Get
+                Return _Maximum
+            End Get
+            Set(value As Integer)
+                _Maximum = value : ShowRange()
+            End Set
+        End Property
+        Public Shadows Property Value As Integer
+            Get
+                Return _Value
+            End Get
+            Set(value As Integer)
+                _Value = value : ShowRange()
+            End Set
+        End Property
+        Private Sub ShowRange()
+            MyBase.Minimum = 0
+            MyBase.Maximum = Math.Max(0, _Maximum - _Minimum)
+            MyBase.Value = Math.Min(MyBase.Maximum, Math.Max(0, _Value - _Minimum))
+        End Sub
     End Class
 End Namespace
 
