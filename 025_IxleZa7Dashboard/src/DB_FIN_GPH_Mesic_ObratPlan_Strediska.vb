@@ -74,7 +74,7 @@ Public Class DB_FIN_GPH_Mesic_ObratPlan_Strediska
 
         ' The keys are branch numbers, so rows come out in ascending key order. An empty list
         ' leaves the table without rows and the chart binds to it as is.
-        col = Obrat.get_BranchTurnover(PO.BranchGroupMode)
+        col = Obrat.BranchTurnover(PO.BranchGroupMode)
         For Each stc In col.Keys
             screc = stc
             data = col.Item(screc)

@@ -51,7 +51,7 @@ Public Class DB_FIN_GPH_Mesic_Obrat_Prodejci
         Dim CFI As New Core.NETCore.BI.CompanyBussinesInfo(Rok_Od, Mes_Od, PO.ViewTurnoverBy)
         ' One row per employee key. With no keys the chart is bound to an empty table.
         For Each ID In CFI.EmployeeTurnover.Keys
-            Dim T = CFI.EmployeeTurnover(ID)
+            Dim T = CFI.EmployeeTurnover()(ID)
             Dim r = dtS.Rows.Add
             r("Popis") = Core.NETCore.Users.User.JmenoUzivatele(ID, True)
             r("Obrat") = T.Turnover

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class DB_FIN_GPH_Mesic_Obrat_Strediska
-    Inherits Dashboard.IDashboardPane
+    Inherits IDashboardPane
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

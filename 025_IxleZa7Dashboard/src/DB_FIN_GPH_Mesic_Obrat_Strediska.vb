@@ -170,7 +170,7 @@ Public Class DB_FIN_GPH_Mesic_Obrat_Strediska
             End If
 
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             ' Runs even after an error or early exit, so OnLoadEnd always restores chart
             ' visibility after OnLoadStart hid both charts.
@@ -216,7 +216,7 @@ Public Class DB_FIN_GPH_Mesic_Obrat_Strediska
 
 #Region "Page options"
 
-    Public Overrides ReadOnly Property PaneOptions() As Dashboard.IDashboardPaneOptions
+    Public Overrides ReadOnly Property PaneOptions() As IDashboardPaneOptions
         Get
             Return New CC(Me)
         End Get

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class DB_FIN_HlidaniObratuZakazniku
-    Inherits Dashboard.IDashboardPane
+    Inherits IDashboardPane
 
     'UserControl overrides the Dispose method to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

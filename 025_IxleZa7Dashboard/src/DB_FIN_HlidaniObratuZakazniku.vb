@@ -4,7 +4,7 @@ Imports Ixleza.Controls
 Imports Core.NETCore.UI
 
 Public Class DB_FIN_HlidaniObratuZakazniku
-    Inherits Dashboard.IDashboardPane
+    Inherits IDashboardPane
 
     Public Overrides ReadOnly Property DataGrid As Core.IxleZaGrid
         Get
@@ -523,7 +523,7 @@ Public Class DB_FIN_HlidaniObratuZakazniku
     Private Class CC
         Inherits IDashboardPaneOptions
 
-        Public Sub New(ByVal Pane As Dashboard.IDashboardPane)
+        Public Sub New(ByVal Pane As IDashboardPane)
             MyBase.New()
             OwnerPane = Pane
         End Sub
@@ -686,7 +686,7 @@ Public Class DB_FIN_HlidaniObratuZakazniku
     ''' A new CC is returned on every call; callers that keep and change one must save it themselves
     ''' for the change to last.
     ''' </summary>
-    Public Overrides ReadOnly Property PaneOptions As Dashboard.IDashboardPaneOptions
+    Public Overrides ReadOnly Property PaneOptions As IDashboardPaneOptions
         Get
             Return New CC(Me)
         End Get

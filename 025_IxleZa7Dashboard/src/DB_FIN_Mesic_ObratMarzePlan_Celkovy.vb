@@ -69,7 +69,7 @@ Public Class DB_FIN_Mesic_ObratMarzePlan_Celkovy
 
         'Set values
         Dim dDatum = Now.AddMonths(PO.MonthsBack * -1)
-        Dim dMena = Currency.Zkratka
+        Dim dMena = Currency.Currency.Zkratka
 
         Dim iYear = dDatum.Year
         Dim iMonth = dDatum.Month

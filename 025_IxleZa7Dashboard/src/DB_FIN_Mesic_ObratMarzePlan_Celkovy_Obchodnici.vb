@@ -74,7 +74,7 @@ Public Class DB_FIN_Mesic_ObratMarzePlan_Celkovy_Obchodnici
 
     ' Only the year and month are used further down. AddMonths clamps the day, so 31 March with
     ' MonthsBack = 1 becomes the last day of February. MonthsBack = 0 means the current month.
-    Dim asOfDate As Date = DateTime.Now.AddMonths(PO.MonthsBack * -1)
+    Dim asOfDate As Date = Date.Now.AddMonths(PO.MonthsBack * -1)
     Dim CurrencySymbol = Core.NETCore.WorldRegions.Currency.Currency.Zkratka
 
     Dim tMonth, tDay, MonthOfYear As Integer

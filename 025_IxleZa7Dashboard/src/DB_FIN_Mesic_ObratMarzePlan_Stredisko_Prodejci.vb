@@ -51,7 +51,7 @@ Public Class DB_FIN_Mesic_ObratMarzePlan_Stredisko_Prodejci
         ' MonthsBack 0 is the current month and 2 in March gives January. Only year and month are
         ' used, so AddMonths clamping the day (31 March minus 1 gives the end of February) does
         ' not matter.
-        Dim db As DateTime = Now.AddMonths(PO.MonthsBack * -1)
+        Dim db As Date = Now.AddMonths(PO.MonthsBack * -1)
         Dim y As Integer = db.Year
         Dim m As Integer = db.Month
         Dim d As Integer = db.Day

@@ -56,7 +56,7 @@ Public Class DB_FIN_Mesic_ObratMarzePlan_Stredisko_Zakaznici
 
         ' Only the year and month of this date are used, so MonthsBack 0 is the current month and
         ' 2 is two calendar months before it.
-        Dim DateFrom As DateTime = Now.AddMonths(PO.MonthsBack * -1)
+        Dim DateFrom As Date = Now.AddMonths(PO.MonthsBack * -1)
 
         Dim DefCurrency As String = WorldRegions.Currency.Currency.Zkratka
 

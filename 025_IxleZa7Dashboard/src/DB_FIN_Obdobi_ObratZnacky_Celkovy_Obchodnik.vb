@@ -53,7 +53,7 @@ Public Class DB_FIN_Obdobi_ObratZnacky_Celkovy_Obchodnik
         Dim dt As New DataTable
         ' Sets the reference month for LastPeriod. With MonthsBack = 2 on 15 May, D is 15 March,
         ' so CI covers March of that year. MonthsBack = 0 gives the current month.
-        Dim D As DateTime = Now.AddMonths(PO.MonthsBack * -1)
+        Dim D As Date = Now.AddMonths(PO.MonthsBack * -1)
 
         Dim DefCurrency As String = Core.NETCore.WorldRegions.Currency.Currency.Zkratka
         Dim L As Integer, LastMonth As Integer, LastDay As Integer, CurrYear As Integer

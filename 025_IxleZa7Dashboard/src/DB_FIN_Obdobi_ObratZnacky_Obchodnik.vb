@@ -7,7 +7,7 @@ Imports Core.NETCore
 ''' Objem obchodu za období poskládaný podle obchodníků a značek. 
 ''' </summary>
 Public Class DB_FIN_Obdobi_ObratZnacky_Obchodnik
-    Inherits Dashboard.IDashboardPane
+    Inherits IDashboardPane
 
 
    

@@ -147,7 +147,7 @@ Public Class DB_WHS_GPH_Nakup_Dodavatele_Mesic
 
     End Sub
 
-    Public Overrides ReadOnly Property PaneOptions() As Global.Core.NETCore.BI.IDashboardPaneOptions
+    Public Overrides ReadOnly Property PaneOptions() As IDashboardPaneOptions
         Get
             Return New CC(Me)
         End Get

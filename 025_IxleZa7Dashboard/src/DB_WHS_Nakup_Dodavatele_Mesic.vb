@@ -50,7 +50,7 @@ Public Class DB_WHS_Nakup_Dodavatele_Mesic
 
         ' Only month and year are used below. AddMonths clamps the day, so on 31 March with
         ' MonthsBack = 1 this gives 28 or 29 February, still the right month.
-        Dim DateFrom As DateTime = Now.AddMonths(-PO.MonthsBack)
+        Dim DateFrom As Date = Now.AddMonths(-PO.MonthsBack)
         Dim CR As String = Currency.Currency.Zkratka
         Dim im As Integer = DateFrom.Month
         Dim iy As Integer = DateFrom.Year

@@ -1,5 +1,5 @@
-Imports IxleZa._7.Core
-Imports IxleZa._7.Core.NETCore
+Imports Core
+Imports Core.NETCore
 Public Class DashBoardPaneList
     Implements IDisposable
     Public Class UI
@@ -23,7 +23,7 @@ Public Class DashBoardPaneList
                 ' Show again on a visible window is skipped.
                 If StaticForms.ConfigForm.Visible = False Then StaticForms.ConfigForm.Show(Parent)
             Catch ex As Exception
-                IxleZa._7.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
             End Try
         End Sub
         ''' <summary>
@@ -698,7 +698,7 @@ Public Class DashBoardPaneList
                 Reader.Close()
                 Return Lst
             Catch ex As Exception
-                IxleZa._7.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
                 Return New List(Of String)
             Finally
                 Database.Close(Reader, Command)
@@ -727,7 +727,7 @@ Public Class DashBoardPaneList
                     Command.ExecuteNonQuery()
                 Next
             Catch ex As Exception
-                IxleZa._7.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
             Finally
                 Database.Close(Command)
             End Try
@@ -780,7 +780,7 @@ Public Class DashBoardPaneList
             End While
             Reader.Close()
         Catch ex As Exception
-            IxleZa._7.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             Database.Close(Reader, Command)
         End Try
@@ -832,7 +832,7 @@ Public Class DashBoardPaneList
                 Command.ExecuteNonQuery()
             Next
         Catch ex As Exception
-            IxleZa._7.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             Database.Close(Command)
         End Try
@@ -854,7 +854,7 @@ Public Class DashBoardPaneList
             Command.ExecuteNonQuery()
             Return MyID
         Catch ex As Exception
-            IxleZa._7.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
             Return -1
         Finally
             Database.Close(Command)
@@ -874,7 +874,7 @@ Public Class DashBoardPaneList
             Command.ExecuteNonQuery()
             Return ID
         Catch ex As Exception
-            IxleZa._7.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
             Return -1
         Finally
             Database.Close(Command)
@@ -892,7 +892,7 @@ Public Class DashBoardPaneList
             Command.ExecuteNonQuery()
             Return True
         Catch ex As Exception
-            IxleZa._7.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
             Return False
         Finally
             Database.Close(Command)
@@ -932,7 +932,7 @@ Public Class DashBoardPaneList
             Lst.Add(n.ID, n)
             Return Lst
         Catch ex As Exception
-            IxleZa._7.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
             Return Lst
         Finally
             Database.Close(Reader, Command)

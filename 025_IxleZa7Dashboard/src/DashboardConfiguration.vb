@@ -10,6 +10,13 @@ Public Class DashboardConfiguration
     ''' <summary>
     ''' Both lists are filled before SetTlacitka, because it reads their selections.
     ''' </summary>
+    Public Sub New(ByVal Config As DashBoardPaneList)
+        InitializeComponent()
+        ActiveConfig = Config
+        Nacist()
+        Loaded = True
+    End Sub
+
     Private Sub Nacist()
         LoadActivePanes()
         LoadAllPanes()
@@ -112,7 +119,7 @@ Public Class DashboardConfiguration
 
     End Sub
 
-    Private Sub DashbordConfiguration_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub DashbordConfiguration_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' This runs on every close, including Zavřít. Saving below uses only ActivePanes.
         ActiveConfig.ClearAllPanes()
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then

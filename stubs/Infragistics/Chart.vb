@@ -18,19 +18,19 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Percentage = 0 : DataInterval : Smart
     End Enum
     Public Enum ChartTypeData
-        XAxisValues = 0 : XSeries : YAxisValues : YSeries
+        XAxisValues = 0 : XSeries : YAxisValues : YSeries : ChartAndLegend : Primary : ItemLabels : VariesBySeries : Row : RowData
     End Enum
     Public Enum ColorModels
-        LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style
+        LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style : LinearStart
     End Enum
     Public Enum ColorScaling
         None = 0 : Increasing : Decreasing : Random : Oscillating
     End Enum
     Public Enum LegendLocation
-        Left = 0 : Right : Top : Bottom
+        Left = 0 : Right : Top : Bottom : Inside
     End Enum
     Public Enum LineDrawStyle
-        Solid = 0 : Dash : Dot : DashDot : DashDotDot
+        Solid = 0 : Dash : Dot : DashDot : DashDotDot : None
     End Enum
     Public Enum PaintElementType
         None = 0 : SolidFill : Gradient : Hatch : Image : CustomBrush
@@ -39,7 +39,7 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Horizontal = 0 : VerticalLeftFacing : VerticalRightFacing : Custom
     End Enum
     Public Enum TooltipStyle
-        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom
+        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent
     End Enum
     Public Enum ChartType
         LineChart = 0 : ColumnChart : BarChart : AreaChart : PieChart
@@ -153,6 +153,7 @@ Namespace Infragistics.Win.UltraWinChart
         Public Property Visible As Boolean
     End Class
     Public Class ChartTitle
+        Public Property Orientation As TextOrientation
         Public Property FontColor As Color = Color.Black
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
@@ -164,6 +165,14 @@ Namespace Infragistics.Win.UltraWinChart
     End Class
     Public Class ChartLineAppearance
         Public Property Thickness As Integer = 1
+    End Class
+    Public Class PieChartAppearance
+        Public Property OthersCategoryPercent As Double
+        Public Property OthersCategoryText As String = ""
+    End Class
+    Public Class ColumnChartAppearance
+        Public Property ColumnSpacing As Integer
+        Public Property SeriesSpacing As Integer
     End Class
 
     Public Class UltraChart
@@ -178,6 +187,9 @@ Namespace Infragistics.Win.UltraWinChart
         Public ReadOnly Property Effects As New ChartEffects
         Public ReadOnly Property Legend As New ChartLegend
         Public ReadOnly Property LineChart As New ChartLineAppearance
+        Public ReadOnly Property PieChart As New PieChartAppearance
+        Public ReadOnly Property DoughnutChart As New PieChartAppearance
+        Public ReadOnly Property ColumnChart As New ColumnChartAppearance
         Public ReadOnly Property TitleTop As New ChartTitle
         Public ReadOnly Property TitleBottom As New ChartTitle
         Public ReadOnly Property TitleLeft As New ChartTitle
@@ -200,6 +212,25 @@ Namespace Infragistics.Win.UltraWinChart
                 iDataSource = value
                 Invalidate()
             End Set
+        End Property
+
+        ''' <summary>Draws the DataSource again.</summary>
+        Public Sub DataBind()
+            Invalidate()
+        End Sub
+
+        ''' <summary>Prints the chart as it is drawn on the screen.</summary>
+        Public ReadOnly Property PrintDocument As System.Drawing.Printing.PrintDocument
+            Get
+                Dim d As New System.Drawing.Printing.PrintDocument
+                AddHandler d.PrintPage, Sub(s, e)
+                                            Using b As New Bitmap(Math.Max(1, Width), Math.Max(1, Height))
+                                                DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
+                                                e.Graphics.DrawImage(b, e.MarginBounds.Location)
+                                            End Using
+                                        End Sub
+                Return d
+            End Get
         End Property
 
         Public Sub ResetData()

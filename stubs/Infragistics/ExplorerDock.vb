@@ -204,6 +204,7 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Public ReadOnly Property Settings As New GroupSettings
         Public Property Visible As Boolean = True
         Public Property Container As Control
+        Public Property ColumnsSpanned As Integer = 1
         Public ReadOnly Property ExplorerBar As UltraExplorerBar
             Get
                 Return TryCast(TreeView, UltraExplorerBar)
@@ -278,6 +279,11 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Public Function Exists(key As String) As Boolean
             Return Base.ContainsKey(key)
         End Function
+        ''' <summary>Moves the group to the index.</summary>
+        Public Sub Reposition(g As UltraExplorerBarGroup, index As Integer)
+            Base.Remove(g)
+            Base.Insert(Math.Max(0, Math.Min(index, Base.Count)), g)
+        End Sub
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return Base.OfType(Of UltraExplorerBarGroup).ToList.GetEnumerator
         End Function

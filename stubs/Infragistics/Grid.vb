@@ -133,6 +133,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property FixedHeaderIndicator As FixedHeaderIndicator
         Public Property GroupByColumnsHidden As Object
         Public Property GroupByRowAppearance As New Appearance
+        Public Property SelectTypeGroupByRow As SelectType
         Public Property GroupByRowInitialExpansionState As GroupByRowInitialExpansionState
         Public Property GroupBySummaryDisplayStyle As GroupBySummaryDisplayStyle
         Public Property GroupBySummaryValueAppearance As New Appearance
@@ -399,6 +400,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.Key = key : ParentIndex = parentIndex
             Columns = New ColumnsCollection(Me)
             SortedColumns = New SortedColumnsCollection(Me)
+            Groups = New UltraGridGroupsCollection(Me)
         End Sub
         Public Property Key As String
         Public Property Index As Integer
@@ -415,6 +417,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property CardView As Boolean
         Public Property Header As New BandHeader
         Public ReadOnly Property SortedColumns As SortedColumnsCollection
+        Public ReadOnly Property Groups As UltraGridGroupsCollection
         Public ReadOnly Property Summaries As New SummarySettingsCollection
         Public ReadOnly Property Layout2 As UltraGridLayout
             Get
@@ -443,6 +446,9 @@ Namespace Infragistics.Win.UltraWinGrid
             If Not Contains(col) Then MyBase.Add(col)
             ApplySort()
             Return col
+        End Function
+        Public Overloads Function Add(column As UltraGridColumn, descending As Boolean, groupBy As Boolean) As UltraGridColumn
+            Return Add(column.Key, descending, groupBy)
         End Function
         Public Shadows Sub Clear()
             MyBase.Clear()
@@ -585,6 +591,13 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property Index As Integer
         Public Property Band As UltraGridBand
         Public ReadOnly Property Header As ColumnHeader
+        ''' <summary>The column group (band Groups) whose header stands over the column.</summary>
+        Public Property Group As UltraGridGroup
+        Public ReadOnly Property Layout As UltraGridLayout
+            Get
+                Return If(Band Is Nothing, Nothing, Band.Layout)
+            End Get
+        End Property
         Public ReadOnly Property RowLayoutColumnInfo As New RowLayoutColumnInfo
         Friend Shown As DataGridViewColumn
         Friend Unbound As Boolean
@@ -1216,6 +1229,12 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property Row As UltraGridRow
         Public ReadOnly Property ReInitialize As Boolean
     End Class
+    Public Class InitializeGroupByRowEventArgs : Inherits EventArgs
+        Public Sub New(row As UltraGridRow)
+            Me.Row = row
+        End Sub
+        Public ReadOnly Property Row As UltraGridRow
+    End Class
     Public Class RowEventArgs : Inherits EventArgs
         Public Sub New(row As UltraGridRow)
             Me.Row = row
@@ -1287,6 +1306,8 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Public Event InitializeLayout As EventHandler(Of InitializeLayoutEventArgs)
         Public Event InitializeRow As EventHandler(Of InitializeRowEventArgs)
+        ''' <summary>Raised for group rows; rows here are not grouped, so it is not raised.</summary>
+        Public Event InitializeGroupByRow As EventHandler(Of InitializeGroupByRowEventArgs)
         Public Event AfterRowActivate As EventHandler
         Public Event BeforeRowActivate As EventHandler(Of RowEventArgs)
         Public Event AfterCellActivate As EventHandler

@@ -165,6 +165,8 @@ Namespace Infragistics.Win.Misc
 
     Public Class UltraButton
         Inherits Button
+        ''' <summary>Space around the text (Infragistics names it as a Size).</summary>
+        Public Shadows Property Padding As Size
         ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
         Public Property BackColorInternal As Color
             Get
@@ -226,6 +228,7 @@ Namespace Infragistics.Win.Misc
         Public Event ClosedUp As EventHandler
         Public Property ShowDropDownArrow As Boolean = True
         Public Property PopupItemKey As String
+        Public Property Style As SplitButtonDisplayStyle
         Public Property PopupItemProvider As Object
         Public Property RightAlignPopup As DefaultableBoolean
         Protected Overrides Sub OnClick(e As EventArgs)

@@ -543,6 +543,7 @@ Namespace Infragistics.Win.UltraWinListView
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
         Public Sub New()
         End Sub
+        Public Property VisibleInDetailsView As DefaultableBoolean
         Public Sub New(key As String)
             Me.Key = key
             Me.Text = key
@@ -599,6 +600,17 @@ Namespace Infragistics.Win.UltraWinListView
             SubItems = New SubItemsCollection(Me)
         End Sub
         Public Shadows ReadOnly Property SubItems As SubItemsCollection
+        Private _Enabled As Boolean = True
+        ''' <summary>A disabled item is shown grey.</summary>
+        Public Property Enabled As Boolean
+            Get
+                Return _Enabled
+            End Get
+            Set(value As Boolean)
+                _Enabled = value
+                ForeColor = If(value, SystemColors.WindowText, SystemColors.GrayText)
+            End Set
+        End Property
         ''' <summary>The item's check box (Checked of the ListViewItem).</summary>
         Public Property CheckState As CheckState
             Get

@@ -2,7 +2,7 @@ Namespace DateTime
 ''' <summary>
 ''' Kalendar: statni svatky podle seznamu svatku (KALENDAR_SeznamSvatku, mesic a den).
 ''' </summary>
-Public Module mdDateTime
+Partial Public Module mdDateTime
 
     ''' <summary>True, kdyz na den a mesic datumu pripada svatek ze seznamu svatku.</summary>
     Public Function JeSvatek(ByVal Datum As Date) As Boolean

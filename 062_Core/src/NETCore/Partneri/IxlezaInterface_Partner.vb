@@ -25,5 +25,8 @@ Public MustInherit Class IxlezaInterface_Partner
     '''<summary>Otevre nastaveni dodavatele.</summary>
     Public MustOverride Sub ShowSetting_Supplier(ByVal IDSupplier As Integer)
 
+    '''<summary>Otevre kartu osoby (kontaktni osoby partnera); True, kdyz se karta ulozila.</summary>
+    Public MustOverride Function OpenPerson(ByVal ID As Integer) As Boolean
+
 End Class
 End Namespace

@@ -8,6 +8,10 @@ Public Class User
     ''' <summary>
     ''' Jmeno osoby (prijmeni a jmeno, v_UZIVATELE_Seznam.Uzivatel); NotFound, kdyz osoba neni.
     ''' </summary>
+    Public Shared Function JmenoUzivatele(ByVal IDUser As Integer) As String
+        Return JmenoUzivatele(IDUser, "")
+    End Function
+
     Public Shared Function JmenoUzivatele(ByVal IDUser As Integer, ByVal NotFound As String) As String
         Dim cm As New SqlCommand("SELECT Uzivatel FROM v_UZIVATELE_Seznam WHERE ID=@ID", Database.Connection)
         Try

@@ -1,0 +1,47 @@
+' Stand-in for Infragistics.Win.UltraWinGrid column groups (UltraGridBand.Groups): named groups that
+' columns join; hiding a group hides its columns.
+Namespace Infragistics.Win.UltraWinGrid
+
+    Public Class UltraGridGroup
+        Friend ReadOnly Band As UltraGridBand
+        Private _Hidden As Boolean
+        Friend Sub New(band As UltraGridBand, key As String, caption As String)
+            Me.Band = band : Me.Key = key
+            Header.Caption = caption
+        End Sub
+        Public ReadOnly Property Key As String
+        Public ReadOnly Property Header As New BandHeader
+        Public Property Hidden As Boolean
+            Get
+                Return _Hidden
+            End Get
+            Set(value As Boolean)
+                _Hidden = value
+                For Each c As UltraGridColumn In Band.Columns
+                    If c.Group Is Me Then c.Hidden = value
+                Next
+            End Set
+        End Property
+    End Class
+
+    Public Class UltraGridGroupsCollection
+        Inherits List(Of UltraGridGroup)
+        Private ReadOnly Band As UltraGridBand
+        Friend Sub New(band As UltraGridBand)
+            Me.Band = band
+        End Sub
+        Public Overloads Function Add(key As String, caption As String) As UltraGridGroup
+            Dim g As New UltraGridGroup(Band, key, caption)
+            MyBase.Add(g)
+            Return g
+        End Function
+        Public Function Exists(key As String) As Boolean
+            Return Me.Any(Function(g) String.Equals(g.Key, key, StringComparison.OrdinalIgnoreCase))
+        End Function
+        Default Public Overloads ReadOnly Property Item(key As String) As UltraGridGroup
+            Get
+                Return Me.First(Function(g) String.Equals(g.Key, key, StringComparison.OrdinalIgnoreCase))
+            End Get
+        End Property
+    End Class
+End Namespace
