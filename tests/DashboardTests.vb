@@ -1,0 +1,79 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' Menu key MAIN_DASHBOARD (IxleZa._7.Dashboard.Dashboard) through 025's own code on the SQL Server
+''' stand-in: the user's saved tile 'month turnover, margin and plan of the whole company' shows the
+''' month's issued documents against the company plan (Core's CompanyBussinesInfo, CompanyPlans).
+''' </summary>
+<Collection("Start")>
+Public Class DashboardTests
+    Implements IDisposable
+    Private ReadOnly IDPane, IDDoklad, IDNakup As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        IDPane = CInt(Value("INSERT INTO UZIVATELE_DashboardPanes (ID_Uzivatel, PaneKey, PaneColumns, PaneHeight, PaneVisible, PaneIndex, PosX, PosY, XMLConfig) VALUES (1, 'FIN_Mesic_ObratMarzePlan_Celkovy', 2, 300, 1, 0, 0, 0, ''); SELECT SCOPE_IDENTITY()"))
+        ' This month's issued document: goods 1000 (2 pieces bought at 300) and a service of 200.
+        IDDoklad = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Stredisko) VALUES (2, 1, getdate(), 1); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, Mnozstvi_Vydej, Cena_Celkem_PoSleve, Cena_Nakup_MJ) VALUES (@ID, 1, 2, 1000, 300), (@ID, 2, 1, 200, 0)", IDDoklad)
+        ' A received document is a purchase and no turnover.
+        IDNakup = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum) VALUES (1, 1, getdate()); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, Mnozstvi_Vydej, Cena_Celkem_PoSleve) VALUES (@ID, 1, 1, 5000)", IDNakup)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM UZIVATELE_DashboardPanes WHERE ID=@ID", IDPane)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (@ID, " & IDNakup & ")", IDDoklad)
+        Value("DELETE FROM DOKLADY WHERE ID IN (@ID, " & IDNakup & ")", IDDoklad)
+        Value("DELETE FROM BI_MonthPlan")
+    End Sub
+
+    ''' <summary>Opens the dashboard as MainFormV9's RunModuleInternal does and waits for the tile's rows.</summary>
+    Private Shared Function OpenTile(ByRef Grd As UltraGrid) As Form
+        Dim F As New IxleZa._7.Dashboard.Dashboard
+        F.ModuleKey = "MAIN_DASHBOARD"
+        F.Show()
+        Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+        Dim Limit = Now.AddSeconds(30)
+        While Grd.Rows.Count = 0 AndAlso Now < Limit
+            Application.DoEvents()
+        End While
+        Return F
+    End Function
+
+    Private Shared Function Row(Grd As UltraGrid, Druh As String) As UltraGridRow
+        Return Grd.Rows.First(Function(r) r.Cells("PodDruhObratu").Value & "" = Druh)
+    End Function
+
+    <Fact>
+    Public Sub MAIN_DASHBOARD_ShowsTheMonthsTurnoverAgainstThePlan()
+        Value("INSERT INTO BI_MonthPlan ([Year], [Month], PlanValue, PlanProfit, PlanServices, ID_Stredisko) VALUES (" & Now.Year & ", " & Now.Month & ", 4000, 800, 1000, 1)")
+        Dim Grd As UltraGrid = Nothing
+        Using F = OpenTile(Grd)
+            Dim Zbozi = Row(Grd, "Zboží"), Sluzby = Row(Grd, "Služby")
+            Assert.Equal(1000D, CDec(Zbozi.Cells("Obrat").Value))
+            Assert.Equal(400D, CDec(Zbozi.Cells("Marze").Value))
+            Assert.Equal(4000D, CDec(Zbozi.Cells("PlanObrat").Value))
+            Assert.Equal(25D, CDec(Zbozi.Cells("PlneniObrat").Value))
+            Assert.Equal(50D, CDec(Zbozi.Cells("PlneniMarze").Value))
+            Assert.Equal(40D, CDec(Zbozi.Cells("MarzePC").Value))
+            Assert.Equal(200D, CDec(Sluzby.Cells("Obrat").Value))
+            Assert.Equal(20D, CDec(Sluzby.Cells("PlneniObrat").Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MAIN_DASHBOARD_WithoutAPlanLeavesThePlanCellsEmpty()
+        Dim Grd As UltraGrid = Nothing
+        Using F = OpenTile(Grd)
+            Dim Zbozi = Row(Grd, "Zboží")
+            Assert.Equal(1000D, CDec(Zbozi.Cells("Obrat").Value))
+            Assert.True(IsDBNull(Zbozi.Cells("PlanObrat").Value))
+            Assert.True(IsDBNull(Zbozi.Cells("PlneniObrat").Value))
+            Assert.True(IsDBNull(Zbozi.Cells("ObratPredpoklad").Value))
+        End Using
+    End Sub
+End Class
