@@ -10,12 +10,11 @@ Imports Infragistics.Win.UltraWinGrid
 <Collection("Start")>
 Public Class DashboardTests
     Implements IDisposable
-    Private ReadOnly IDPane, IDDoklad, IDNakup As Integer
+    Private ReadOnly IDDoklad, IDNakup As Integer
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
-        IDPane = CInt(Value("INSERT INTO UZIVATELE_DashboardPanes (ID_Uzivatel, PaneKey, PaneColumns, PaneHeight, PaneVisible, PaneIndex, PosX, PosY, XMLConfig) VALUES (1, 'FIN_Mesic_ObratMarzePlan_Celkovy', 2, 300, 1, 0, 0, 0, ''); SELECT SCOPE_IDENTITY()"))
         ' This month's issued document: goods 1000 (2 pieces bought at 300) and a service of 200.
         IDDoklad = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Stredisko) VALUES (2, 1, getdate(), 1); SELECT SCOPE_IDENTITY()"))
         Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, Mnozstvi_Vydej, Cena_Celkem_PoSleve, Cena_Nakup_MJ) VALUES (@ID, 1, 2, 1000, 300), (@ID, 2, 1, 200, 0)", IDDoklad)
@@ -25,14 +24,15 @@ Public Class DashboardTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Value("DELETE FROM UZIVATELE_DashboardPanes WHERE ID=@ID", IDPane)
-        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (@ID, " & IDNakup & ")", IDDoklad)
-        Value("DELETE FROM DOKLADY WHERE ID IN (@ID, " & IDNakup & ")", IDDoklad)
+        Value("DELETE FROM UZIVATELE_DashboardPanes WHERE ID_Uzivatel=1")
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad>=@ID", IDDoklad)
+        Value("DELETE FROM DOKLADY WHERE ID>=@ID", IDDoklad)
         Value("DELETE FROM BI_MonthPlan")
     End Sub
 
     ''' <summary>Opens the dashboard as MainFormV9's RunModuleInternal does and waits for the tile's rows.</summary>
-    Private Shared Function OpenTile(ByRef Grd As UltraGrid) As Form
+    Private Shared Function OpenTile(PaneKey As String, ByRef Grd As UltraGrid) As Form
+        Value("INSERT INTO UZIVATELE_DashboardPanes (ID_Uzivatel, PaneKey, PaneColumns, PaneHeight, PaneVisible, PaneIndex, PosX, PosY, XMLConfig) VALUES (1, '" & PaneKey & "', 2, 300, 1, 0, 0, 0, '')")
         Dim F As New IxleZa._7.Dashboard.Dashboard
         F.ModuleKey = "MAIN_DASHBOARD"
         F.Show()
@@ -52,7 +52,7 @@ Public Class DashboardTests
     Public Sub MAIN_DASHBOARD_ShowsTheMonthsTurnoverAgainstThePlan()
         Value("INSERT INTO BI_MonthPlan ([Year], [Month], PlanValue, PlanProfit, PlanServices, ID_Stredisko) VALUES (" & Now.Year & ", " & Now.Month & ", 4000, 800, 1000, 1)")
         Dim Grd As UltraGrid = Nothing
-        Using F = OpenTile(Grd)
+        Using F = OpenTile("FIN_Mesic_ObratMarzePlan_Celkovy", Grd)
             Dim Zbozi = Row(Grd, "Zboží"), Sluzby = Row(Grd, "Služby")
             Assert.Equal(1000D, CDec(Zbozi.Cells("Obrat").Value))
             Assert.Equal(400D, CDec(Zbozi.Cells("Marze").Value))
@@ -68,12 +68,34 @@ Public Class DashboardTests
     <Fact>
     Public Sub MAIN_DASHBOARD_WithoutAPlanLeavesThePlanCellsEmpty()
         Dim Grd As UltraGrid = Nothing
-        Using F = OpenTile(Grd)
+        Using F = OpenTile("FIN_Mesic_ObratMarzePlan_Celkovy", Grd)
             Dim Zbozi = Row(Grd, "Zboží")
             Assert.Equal(1000D, CDec(Zbozi.Cells("Obrat").Value))
             Assert.True(IsDBNull(Zbozi.Cells("PlanObrat").Value))
             Assert.True(IsDBNull(Zbozi.Cells("PlneniObrat").Value))
             Assert.True(IsDBNull(Zbozi.Cells("ObratPredpoklad").Value))
+        End Using
+    End Sub
+
+    ''' <summary>One issued document for a customer, months back from now.</summary>
+    Private Shared Sub Sale(IDKontakt As Integer, MonthsBack As Integer, Amount As Integer)
+        Dim ID = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt) VALUES (2, 1, dateadd(month, -" & MonthsBack & ", getdate()), " & IDKontakt & "); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, Mnozstvi_Vydej, Cena_Celkem_PoSleve) VALUES (@ID, 1, 1, " & Amount & ")", ID)
+    End Sub
+
+    <Fact>
+    Public Sub MAIN_DASHBOARD_CustomerWatchComparesThisMonthWithTheReferenceAverage()
+        ' Six reference months: 600 last month is an average of 100; 1200 two months ago is 200.
+        Sale(901, 1, 600) : Sale(901, 0, 1000) : Sale(902, 2, 1200)
+        Dim Grd As UltraGrid = Nothing
+        Using F = OpenTile("FIN_HlidaniObratuZakazniku", Grd)
+            Dim Rostouci = Grd.Rows.First(Function(r) CInt(r.Cells("ID").Value) = 901)
+            Dim Klesajici = Grd.Rows.First(Function(r) CInt(r.Cells("ID").Value) = 902)
+            Assert.Equal(100D, CDec(Rostouci.Cells("TurnoverAvgReference").Value))
+            Assert.Equal(900D, CDec(Rostouci.Cells("TurnoverPercentChange").Value))
+            Assert.Equal(1, CInt(Rostouci.Cells("IDChangeType").Value))
+            Assert.Equal(-100D, CDec(Klesajici.Cells("TurnoverPercentChange").Value))
+            Assert.Equal(2, CInt(Klesajici.Cells("IDChangeType").Value))
         End Using
     End Sub
 End Class

@@ -69,10 +69,11 @@ Public Class TurnoverWatcher
         Dim Current As New Date(Now.Year, Now.Month, 1)
         Dim Months As New Dictionary(Of Integer, Dictionary(Of Integer, Double()))
         Dim Info As New Dictionary(Of Integer, TurnoverWatchInfo)
-        Dim cm As New SqlCommand("SELECT d.ID_Kontakt, datediff(month, @Od, d.Datum) AS Mesic, max(isnull(d.ID_Stredisko, 0)) AS ID_Stredisko, max(isnull(d.ID_Obchodnik, 0)) AS ID_Obchodnik, " &
-                                 "sum(isnull(p.Cena_Celkem_PoSleve, 0)) AS Obrat, sum(isnull(p.Cena_Celkem_PoSleve, 0) - isnull(p.Mnozstvi_Vydej, 0) * isnull(p.Cena_Nakup_MJ, 0)) AS Marze " &
+        Dim cm As New SqlCommand("SELECT ID_Kontakt, Mesic, max(ID_Stredisko) AS ID_Stredisko, max(ID_Obchodnik) AS ID_Obchodnik, sum(Obrat) AS Obrat, sum(Marze) AS Marze FROM " &
+                                 "(SELECT d.ID_Kontakt, datediff(month, @Od, d.Datum) AS Mesic, isnull(d.ID_Stredisko, 0) AS ID_Stredisko, isnull(d.ID_Obchodnik, 0) AS ID_Obchodnik, " &
+                                 "isnull(p.Cena_Celkem_PoSleve, 0) AS Obrat, isnull(p.Cena_Celkem_PoSleve, 0) - isnull(p.Mnozstvi_Vydej, 0) * isnull(p.Cena_Nakup_MJ, 0) AS Marze " &
                                  "FROM DOKLADY d JOIN DOKLADY_Polozky p ON p.ID_Doklad=d.ID WHERE d.ID_TypDokladu=2 AND d.ID_Kontakt IS NOT NULL AND d.Datum>=@Od AND d.Datum<@Do" & Where &
-                                 " GROUP BY d.ID_Kontakt, datediff(month, @Od, d.Datum)", Database.Connection)
+                                 ") x GROUP BY ID_Kontakt, Mesic", Database.Connection)
         Dim rd As SqlDataReader = Nothing
         Try
             cm.Parameters.AddWithValue("@Od", Current.AddMonths(-ReferenceMonths))
