@@ -10,11 +10,13 @@ Imports Infragistics.Win.UltraWinGrid
 <Collection("Start")>
 Public Class DashboardTests
     Implements IDisposable
-    Private ReadOnly IDDoklad, IDNakup As Integer
+    Private ReadOnly IDDoklad, IDNakup, LastPane, LastPlan As Integer
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        LastPane = CInt(Value("SELECT isnull(max(ID), 0) FROM UZIVATELE_DashboardPanes"))
+        LastPlan = CInt(Value("SELECT isnull(max(ID), 0) FROM BI_MonthPlan"))
         ' This month's issued document: goods 1000 (2 pieces bought at 300) and a service of 200.
         IDDoklad = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Stredisko) VALUES (2, 1, getdate(), 1); SELECT SCOPE_IDENTITY()"))
         Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, Mnozstvi_Vydej, Cena_Celkem_PoSleve, Cena_Nakup_MJ) VALUES (@ID, 1, 2, 1000, 300), (@ID, 2, 1, 200, 0)", IDDoklad)
@@ -24,10 +26,10 @@ Public Class DashboardTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Value("DELETE FROM UZIVATELE_DashboardPanes WHERE ID_Uzivatel=1")
+        Value("DELETE FROM UZIVATELE_DashboardPanes WHERE ID>@ID", LastPane)
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad>=@ID", IDDoklad)
         Value("DELETE FROM DOKLADY WHERE ID>=@ID", IDDoklad)
-        Value("DELETE FROM BI_MonthPlan")
+        Value("DELETE FROM BI_MonthPlan WHERE ID>@ID", LastPlan)
     End Sub
 
     ''' <summary>Opens the dashboard as MainFormV9's RunModuleInternal does and waits for the tile's rows.</summary>
@@ -81,6 +83,30 @@ Public Class DashboardTests
     Private Shared Sub Sale(IDKontakt As Integer, MonthsBack As Integer, Amount As Integer)
         Dim ID = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt) VALUES (2, 1, dateadd(month, -" & MonthsBack & ", getdate()), " & IDKontakt & "); SELECT SCOPE_IDENTITY()"))
         Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, Mnozstvi_Vydej, Cena_Celkem_PoSleve) VALUES (@ID, 1, 1, " & Amount & ")", ID)
+    End Sub
+
+    ''' <summary>An issued document of the centre: Druh 1 invoice, another kind a delivery note.</summary>
+    Private Shared Sub Issued(IDStredisko As Integer, Druh As Integer, Splatnost As String, Amount As Integer, Uhrazeno As Integer)
+        Dim ID = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Stredisko, Splatnost, Uhrazeno) VALUES (2, " & Druh & ", getdate(), " & IDStredisko & ", " & Splatnost & ", " & Uhrazeno & "); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, Mnozstvi_Vydej, Cena_Celkem_PoSleve) VALUES (@ID, 1, 1, " & Amount & ")", ID)
+    End Sub
+
+    <Fact>
+    Public Sub MAIN_DASHBOARD_ReceivablesSplitByDueDateAndSkipPaidCentres()
+        ' Besides this month's invoice of 1200 without a due date: an overdue one partly paid, a
+        ' delivery note, and a centre whose only invoice is paid.
+        Issued(1, 1, "dateadd(day, -1, getdate())", 1000, 400)
+        Issued(1, 2, "NULL", 300, 0)
+        Issued(2, 1, "dateadd(day, -1, getdate())", 700, 700)
+        Dim Grd As UltraGrid = Nothing
+        Using F = OpenTile("FIN_Pohledavky_Celkove", Grd)
+            Dim Stredisko = Grd.Rows.First(Function(r) CInt(r.Cells("ID").Value) = 1)
+            Assert.Equal(1200D, CDec(Stredisko.Cells("Pred").Value))
+            Assert.Equal(600D, CDec(Stredisko.Cells("Po").Value))
+            Assert.Equal(300D, CDec(Stredisko.Cells("Vydejky").Value))
+            Assert.Equal(2100D, CDec(Stredisko.Cells("Celkem").Value))
+            Assert.DoesNotContain(Grd.Rows, Function(r) CInt(r.Cells("ID").Value) = 2)
+        End Using
     End Sub
 
     <Fact>

@@ -28,6 +28,7 @@ Public Class TodayTests
     <Fact>
     Public Sub CompanyPlan_ShowsThisAndLastMonthsPlanOfAllCentres()
         Dim M0 = Now, M1 = Now.AddMonths(-1)
+        Dim LastPlan = CInt(Value("SELECT isnull(max(ID), 0) FROM BI_MonthPlan"))
         Value("INSERT INTO BI_MonthPlan ([Year], [Month], PlanValue, ID_Stredisko) VALUES (" & M0.Year & ", " & M0.Month & ", 300000, 1), (" & M0.Year & ", " & M0.Month & ", 100000, 2), (" & M1.Year & ", " & M1.Month & ", 250000, 1)")
         Try
             Using F = Host(1)
@@ -39,7 +40,7 @@ Public Class TodayTests
                 Assert.Equal(-1, Bar1.Minimum)
             End Using
         Finally
-            Value("DELETE FROM BI_MonthPlan")
+            Value("DELETE FROM BI_MonthPlan WHERE ID>@ID", LastPlan)
         End Try
     End Sub
 
