@@ -38,6 +38,9 @@ Public Class ProjectTests
         End Function
         Public Overrides Sub ShowSetting_Supplier(IDSupplier As Integer)
         End Sub
+        Public Overrides Function OpenPerson(ID As Integer) As Boolean
+            Return False
+        End Function
     End Class
 
     Public Sub New(Fixture As StartFixture)

@@ -18,16 +18,6 @@ Namespace Infragistics.Win.UltraWinListView
 End Namespace
 
 Namespace Infragistics.Win.UltraWinGrid
-    Public Class InitializeGroupByRowEventArgs : Inherits EventArgs
-        Public Sub New(row As UltraGridRow, reInitialize As Boolean)
-            Me.Row = row : Me.ReInitialize = reInitialize
-        End Sub
-        Public ReadOnly Property Row As UltraGridRow
-        Public ReadOnly Property ReInitialize As Boolean
-    End Class
-End Namespace
-
-Namespace Infragistics.Win.UltraWinGrid
     ''' <summary>The rows fixed at the top of a rows collection.</summary>
     Public Class FixedRowsCollection
         Inherits List(Of UltraGridRow)

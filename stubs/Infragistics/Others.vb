@@ -544,6 +544,7 @@ Namespace Infragistics.Win.UltraWinListView
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
         Public Sub New()
         End Sub
+        Public Property VisibleInDetailsView As DefaultableBoolean
         Public Sub New(key As String)
             Me.Key = key
             Me.Text = key
@@ -600,6 +601,17 @@ Namespace Infragistics.Win.UltraWinListView
             SubItems = New SubItemsCollection(Me)
         End Sub
         Public Shadows ReadOnly Property SubItems As SubItemsCollection
+        Private _Enabled As Boolean = True
+        ''' <summary>A disabled item is shown grey.</summary>
+        Public Property Enabled As Boolean
+            Get
+                Return _Enabled
+            End Get
+            Set(value As Boolean)
+                _Enabled = value
+                ForeColor = If(value, SystemColors.WindowText, SystemColors.GrayText)
+            End Set
+        End Property
         ''' <summary>The item's check box (Checked of the ListViewItem).</summary>
         Public Property CheckState As CheckState
             Get
@@ -908,6 +920,39 @@ Namespace Infragistics.Win.UltraWinProgressBar
         Public Property ShowInTaskbar As Boolean
         Public Property Text2 As String
         Public Shadows Property BorderStyle As UIElementBorderStyle
+        ''' <summary>Every style draws as the Windows Forms continuous bar.</summary>
+        Public Shadows Property Style As ProgressBarStyle
+        ' The range may go below zero (Windows Forms' bar may not): the bar below shows it shifted.
+        Private _Minimum As Integer = 0, _Maximum As Integer = 100, _Value As Integer = 0
+        Public Shadows Property Minimum As Integer
+            Get
+                Return _Minimum
+            End Get
+            Set(value As Integer)
+                _Minimum = value : ShowRange()
+            End Set
+        End Property
+        Public Shadows Property Maximum As Integer
+            Get
+                Return _Maximum
+            End Get
+            Set(value As Integer)
+                _Maximum = value : ShowRange()
+            End Set
+        End Property
+        Public Shadows Property Value As Integer
+            Get
+                Return _Value
+            End Get
+            Set(value As Integer)
+                _Value = value : ShowRange()
+            End Set
+        End Property
+        Private Sub ShowRange()
+            MyBase.Minimum = 0
+            MyBase.Maximum = Math.Max(0, _Maximum - _Minimum)
+            MyBase.Value = Math.Min(MyBase.Maximum, Math.Max(0, _Value - _Minimum))
+        End Sub
     End Class
 End Namespace
 

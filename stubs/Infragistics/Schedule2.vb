@@ -525,6 +525,12 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Property ShowIncrementButtons As DefaultableBoolean
         Public Property ShowMinMaxButtons As DefaultableBoolean
     End Class
+    Public Class TrackBarTickmarkSettings
+        Public Property Extent As Integer
+        Public Property Visible As DefaultableBoolean
+        Public Property Frequency As Integer
+        Public Property TrackOffset As Integer
+    End Class
     Public Class TrackBarMidpointSettings
         Public Property Extent As Integer
         Public Property Location As TickmarkLocation
@@ -568,6 +574,17 @@ Namespace Infragistics.Win.UltraWinEditors
         End Property
         Public ReadOnly Property ButtonSettings As New TrackBarButtonSettings
         Public ReadOnly Property MidpointSettings As New TrackBarMidpointSettings
+        Public Property TickmarkSettingsMajor As New TrackBarTickmarkSettings
+        Public Property TickmarkSettingsMinor As New TrackBarTickmarkSettings
         Public Property ViewStyle As TrackBarViewStyle
+        Public Shadows Property Padding As Size
+        Public Property ValueObject As Object
+            Get
+                Return Value
+            End Get
+            Set(value As Object)
+                Me.Value = CInt(value)
+            End Set
+        End Property
     End Class
 End Namespace

@@ -1,7 +1,6 @@
 Namespace NETCore.Warehouse.SkladoveKarty
 ''' <summary>
-''' Drzi rozhrani skladovych karet skupiny, ktere pri startu preda MapClasses (SetNew), a vraci
-''' ho (GetNew).
+''' Drzi rozhrani skladovych skupin, ktere pri startu preda MapClasses (SetNew), a vraci ho (GetNew).
 ''' </summary>
 Public Class Skupina
     Private Shared iInterface As IxlezaInterface_Skupina = Nothing
