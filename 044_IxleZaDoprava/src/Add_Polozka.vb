@@ -1,4 +1,4 @@
-Imports IxleZa.Core.NETCore.UI
+Imports Core.NETCore.UI
 
 ''' <summary>
 ''' Modal dialog with recipient and transport name labels and one text field for the requested

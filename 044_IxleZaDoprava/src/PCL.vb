@@ -1,7 +1,7 @@
 Option Explicit On
 
 Imports System.Reflection
-Imports IxleZa.Core
+Imports Core
 
 Public Class PCL
 #Region "Nakladovy list"

@@ -159,7 +159,7 @@ Public Class Tisk_HromadnyNakList
         ' a failure there leaves them changed but the checkbox as it was.
         Try
             'Zjisteni cesty k souboru Report
-            Dim DocSetting As Core.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
+            Dim DocSetting As Core.[Shared].Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
             'Nastaveni hodnot pro soubory nastaveni Reportu
             Me.nm_Kopie.Value = DocSetting.Copies
             Call Set_Printer(DocSetting.Printer)

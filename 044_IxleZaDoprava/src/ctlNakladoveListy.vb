@@ -764,8 +764,9 @@ Public Class ctlNakladoveListy
                 frm.Nacist()
                 frm.ShowDialog()
             Case "Export_Spec"
-                Dim frmE As New FrmExport(Grd)
-                frmE.ShowDialog()
+                ' FrmExport (the carriers' export files) is out of the build until Core holds its exporter.
+                'Dim frmE As New FrmExport(Grd)
+                'frmE.ShowDialog()
             Case "Vazba"
                 Core.NETCore.Doklady.UniversalController.Open(Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & ""))
             Case "Print_NaklListy"
@@ -782,7 +783,7 @@ Public Class ctlNakladoveListy
     Private Sub Print_NaklListy()
         Dim frm As New Tisk_HromadnyNakList
         If frm.ShowDialog() = DialogResult.OK Then
-            Dim PrintSetting As Core.Setting.Structures.PrintDocumentSetting
+            Dim PrintSetting As Core.[Shared].Setting.Structures.PrintDocumentSetting
             PrintSetting = SettingForPrint.DocumentSetting(frm.IDTiskopis)
             Dim sPrinterName As String = ""
             ' With the internal input/output server the printer saved for the form is used; in

@@ -30,7 +30,7 @@ Public Class frmList_NakladoveListy
 
 
 
-        Dim zdroj As Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(DefaultDocID)
+        Dim zdroj As Core.[Shared].Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(DefaultDocID)
 
 
         ' An Integer ID of 42 gives the filter "WHERE ID=42"; printer, copies, quality and tray

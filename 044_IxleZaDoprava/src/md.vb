@@ -1,13 +1,13 @@
 Imports System.Windows.Forms
 Imports System.Drawing
-Imports IxleZa.Core
+Imports Core
 #Region " Imports "
 Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win.UltraWinTabControl
 Imports Infragistics.Win.UltraWinToolbars
 Imports System.Data.SqlClient
-Imports IxleZa.Core.NETCore.Database
-Imports IxleZa.Core.NETCore.UI
+Imports Core.NETCore.Database
+Imports Core.NETCore.UI
 Imports System.Reflection
 #End Region
 

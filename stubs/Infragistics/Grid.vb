@@ -910,6 +910,12 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return False
             End Get
         End Property
+        ''' <summary>Filtered-out rows are the hidden ones here (FilteredInRowCount counts the shown rows).</summary>
+        Public ReadOnly Property IsFilteredOut As Boolean
+            Get
+                Return Hidden
+            End Get
+        End Property
         Public Property Hidden As Boolean
             Get
                 Return Not Shown.Visible

@@ -5,3 +5,14 @@
 Partial Public Class CoreOld
     Inherits Global.Core.Shared.CoreOld
 End Class
+
+Partial Public Class CoreOld
+    ''' <summary>Razeni polozek v seznamech (Ciselnik.FillList): NoSort necha poradi ciselniku.</summary>
+    Public Enum enums_CntrSortType
+        NoSort = 0
+    End Enum
+
+    Public Enum enums_CntrSortOrder
+        Ascending = 0
+    End Enum
+End Class

@@ -13,7 +13,7 @@ Public Module UI
     ''' na zacatek polozku -1 &lt;Globální nastavení&gt;. Vybere tiskopis Selected; kdyz neni v
     ''' seznamu, vybere se s SelectFirst prvni polozka.
     ''' </summary>
-    Public Sub GetList_AvailableDocs(ByVal ID_Skupina As Integer, ByVal Combo As UltraComboEditor, ByVal Selected As Integer, Optional ByVal AddGlobal As Boolean = False, Optional ByVal SelectFirst As Boolean = True)
+    Public Sub GetList_AvailableDocs(ByVal ID_Skupina As Integer, ByVal Combo As UltraComboEditor, Optional ByVal Selected As Integer = -1, Optional ByVal AddGlobal As Boolean = False, Optional ByVal SelectFirst As Boolean = True)
         Combo.Items.Clear()
         If AddGlobal Then Combo.Items.Add(-1, "<Globální nastavení>")
         Dim cm As New SqlCommand("SELECT ID, Nazev FROM PRINT_Report with (nolock) WHERE ID_Skupina=@ID_Skupina ORDER BY SortIndex, ID", Global.Core.NETCore.Database.Connection)
@@ -67,14 +67,14 @@ Public Module UI
     ''' <summary>
     ''' Naplni seznam kvalitami tisku a vybere Selected.
     ''' </summary>
-    Public Sub GetList_Quality(ByVal Combo As UltraComboEditor, ByVal Selected As Quality)
+    Public Sub GetList_Quality(ByVal Combo As UltraComboEditor, Optional ByVal Selected As Quality = Quality.Default)
         FillEnum(Combo, GetType(Quality), CInt(Selected))
     End Sub
 
     ''' <summary>
     ''' Naplni seznam zdroji papiru a vybere Selected.
     ''' </summary>
-    Public Sub GetList_PaperSource(ByVal Combo As UltraComboEditor, ByVal Selected As PrintPaperSource)
+    Public Sub GetList_PaperSource(ByVal Combo As UltraComboEditor, Optional ByVal Selected As PrintPaperSource = PrintPaperSource.Default)
         FillEnum(Combo, GetType(PrintPaperSource), CInt(Selected))
     End Sub
 

@@ -41,5 +41,19 @@ Public Class Doprava
             End Try
         End Get
     End Property
+
+    ''' <summary>
+    ''' True, kdyz se u dopravy IDDoprava (DOPRAVA_CIS_SeznamDoprav) ma pri odeslani zasilky snimat
+    ''' carovy kod (DotazNa_CarovyKod = 1); neexistujici doprava da False.
+    ''' </summary>
+    Public Shared Function DotazNa_CarovyKod(ByVal IDDoprava As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT DotazNa_CarovyKod FROM DOPRAVA_CIS_SeznamDoprav WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDDoprava)
+            Return Val(cm.ExecuteScalar & "") = 1
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -37,5 +37,26 @@ Public Class UI
             Return True
         End Using
     End Function
+    ''' <summary>
+    ''' Naplni Cbo dopravami (DOPRAVA_CIS_SeznamDoprav: hodnota ID, text NazevDopravy) a vybere
+    ''' IDDoprava. S PrazdnaPolozka je na zacatku polozka -1 s textem TextPrazdne.
+    ''' </summary>
+    Public Shared Sub FillListOfDopravy(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDDoprava As Integer, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal TextPrazdne As String = "")
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(-1, TextPrazdne)
+        Dim cm As New SqlCommand("SELECT ID, NazevDopravy FROM DOPRAVA_CIS_SeznamDoprav ORDER BY NazevDopravy", Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            rd = cm.ExecuteReader
+            While rd.Read
+                Cbo.Items.Add(CInt(rd("ID")), Trim(rd("NazevDopravy") & ""))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        For i As Integer = 0 To Cbo.Items.Count - 1
+            If CInt(Cbo.Items(i).DataValue) = IDDoprava Then Cbo.SelectedIndex = i
+        Next
+    End Sub
 End Class
 End Namespace

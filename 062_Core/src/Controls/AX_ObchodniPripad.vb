@@ -1,0 +1,134 @@
+''' <summary>
+''' Vazba na obchodni pripad (PRIPADY): cislo a datum vybraneho pripadu s tlacitky vybrat a zrusit.
+''' Zalozit ani otevrit pripad odtud nelze, dokud Core nema rozhrani k oknum obchodnich pripadu;
+''' View_AddButton a View_EditButton se proto jen pamatuji.
+''' </summary>
+Public Class AX_ObchodniPripad
+    Inherits UserControl
+
+    Public Enum AXFormat
+        Classic = 0
+    End Enum
+
+    Friend WithEvents LblPripad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}
+    Friend WithEvents BtnGet As New Ixleza.Controls.IStandardButton With {.Dock = DockStyle.Right, .Width = 24, .Text = "..."}
+    Friend WithEvents btnClear As New Ixleza.Controls.IStandardButton With {.Dock = DockStyle.Right, .Width = 24, .Text = "X"}
+
+    Private iIDPripad As Integer = -1
+    Private iReadOnly As Boolean
+
+    Public Sub New()
+        Controls.Add(LblPripad)
+        Controls.Add(btnClear)
+        Controls.Add(BtnGet)
+        Height = 22
+    End Sub
+
+    Public Property Format As AXFormat
+    ''' <summary>Partner, jehoz pripady se nabizeji; -1 vsichni.</summary>
+    Public Property IDKontakt As Integer = -1
+    Public Property View_AddButton As Boolean
+    Public Property View_EditButton As Boolean
+
+    Public Property View_GetButton As Boolean
+        Get
+            Return BtnGet.Visible
+        End Get
+        Set(ByVal value As Boolean)
+            BtnGet.Visible = value
+        End Set
+    End Property
+    Public Property View_ClearButton As Boolean
+        Get
+            Return btnClear.Visible
+        End Get
+        Set(ByVal value As Boolean)
+            btnClear.Visible = value
+        End Set
+    End Property
+    Public Property BackColor_Label As Color
+        Get
+            Return LblPripad.BackColor
+        End Get
+        Set(ByVal value As Color)
+            LblPripad.BackColor = value
+        End Set
+    End Property
+    Public Property ForeColor_Label As Color
+        Get
+            Return LblPripad.ForeColor
+        End Get
+        Set(ByVal value As Color)
+            LblPripad.ForeColor = value
+        End Set
+    End Property
+    Public Property IsReadOnly As Boolean
+        Get
+            Return iReadOnly
+        End Get
+        Set(ByVal value As Boolean)
+            iReadOnly = value
+            Nacist()
+        End Set
+    End Property
+
+    ''' <summary>ID vybraneho pripadu; -1 (i 0) zadny.</summary>
+    Public Property IDPripad As Integer
+        Get
+            Return iIDPripad
+        End Get
+        Set(ByVal value As Integer)
+            iIDPripad = If(value < 1, -1, value)
+            Nacist()
+        End Set
+    End Property
+
+    Private Sub Nacist()
+        LblPripad.Text = "<není>"
+        If iIDPripad > 0 Then
+            Dim cm As New SqlCommand("SELECT Cislo FROM PRIPADY WHERE ID=@ID", NETCore.Database.Connection)
+            cm.Parameters.AddWithValue("@ID", iIDPripad)
+            Try
+                Dim Cislo As Object = cm.ExecuteScalar
+                If Cislo Is Nothing Then iIDPripad = -1 Else LblPripad.Text = Trim(Cislo & "")
+            Finally
+                NETCore.Database.Close(cm)
+            End Try
+        End If
+        btnClear.Enabled = iIDPripad > 0 And Not iReadOnly
+        BtnGet.Enabled = Not iReadOnly
+    End Sub
+
+    ''' <summary>Nabidne pripady partnera IDKontakt (vsechny, je-li -1).</summary>
+    Private Sub BtnGet_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnGet.Click
+        Dim cm As New SqlCommand("SELECT ID, Cislo, Datum FROM PRIPADY WHERE @IDKontakt=-1 OR ID_Kontakt=@IDKontakt ORDER BY Datum DESC", NETCore.Database.Connection)
+        cm.Parameters.AddWithValue("@IDKontakt", IDKontakt)
+        Dim tbl As New DataTable
+        Try
+            tbl.Load(cm.ExecuteReader)
+        Finally
+            NETCore.Database.Close(cm)
+        End Try
+        Using frm As New Form, grd As New DataGridView, btnOK As New Button
+            frm.Text = Ixleza.Controls.TSaver.TranslateObject("Výběr obchodního případu")
+            frm.StartPosition = FormStartPosition.CenterParent
+            frm.ClientSize = New Size(420, 300)
+            grd.Dock = DockStyle.Fill
+            grd.ReadOnly = True
+            grd.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            grd.MultiSelect = False
+            grd.DataSource = tbl
+            btnOK.Text = "OK"
+            btnOK.Dock = DockStyle.Bottom
+            btnOK.DialogResult = DialogResult.OK
+            frm.Controls.Add(grd)
+            frm.Controls.Add(btnOK)
+            frm.AcceptButton = btnOK
+            If frm.ShowDialog() = DialogResult.OK AndAlso grd.CurrentRow IsNot Nothing Then IDPripad = CInt(grd.CurrentRow.Cells("ID").Value)
+        End Using
+    End Sub
+
+    Private Sub btnClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClear.Click
+        IDPripad = -1
+    End Sub
+End Class

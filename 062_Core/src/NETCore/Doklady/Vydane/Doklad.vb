@@ -1,0 +1,21 @@
+Namespace NETCore.Doklady.Vydane
+''' <summary>
+''' Vydane doklady (DOKLADY) podle ID.
+''' </summary>
+Public Class Doklad
+
+    ''' <summary>Doprava dokladu (DOKLADY.ID_Doprava); doklad bez dopravy nebo neexistujici da -1.</summary>
+    Public Shared ReadOnly Property IDDoprava(ByVal ID As Integer) As Integer
+        Get
+            Dim cm As New SqlCommand("SELECT ID_Doprava FROM DOKLADY WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                Dim r As Object = cm.ExecuteScalar
+                Return If(r Is Nothing OrElse IsDBNull(r), -1, CInt(r))
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+    End Property
+End Class
+End Namespace
