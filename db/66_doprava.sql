@@ -115,8 +115,13 @@ CREATE TABLE PRIPADY (
 )
 GO
 
--- The transport of an issued document (Core.NETCore.Doklady.Vydane.Doklad.IDDoprava).
+-- The transport, recipient and amount of an issued document (Core.NETCore.Doklady.Vydane.Doklad.IDDoprava,
+-- the loading list's print dialogs Tisk_NakList and Tisk_Seznam).
 ALTER TABLE DOKLADY ADD ID_Doprava int NULL
+GO
+ALTER TABLE DOKLADY ADD ID_Prijemce int NULL
+GO
+ALTER TABLE DOKLADY ADD Castka decimal(18,2) NULL
 GO
 
 -- Whether a print form goes through the print server (Core.Printing.ReportSetting.UsePrintServer).
