@@ -25,6 +25,7 @@ Public Class DopravaTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Ixleza.Controls.TSaver.ActiveLanguage = Language
         Value("DELETE FROM OBROLIN_PrintSpooler WHERE ReportName=N'Nákladový list test'; DELETE FROM PRINT_Report WHERE Nazev=N'Nákladový list test'")
+        Value("DELETE FROM DOKLADY WHERE Cislo_Dokladu=N'FV-NL-1'; DELETE FROM DOPRAVA_CIS_SeznamDoprav WHERE NazevDopravy=N'Kurýr s kódem'")
         Value("DELETE FROM DOPRAVA_NakladoveListy WHERE Prijemce_NazevFirmy=N'" & Prijemce & "'")
     End Sub
 
@@ -186,6 +187,26 @@ Public Class DopravaTests
                                                           Find(Of Button)(Dlg, "BtnTisk").PerformClick()
                                                       End Sub, Answer(DialogResult.Yes))
             Assert.Equal(CStr(ID), Value("SELECT ReportQry FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID", IDReport))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub NAKLISTY_ScanAsksForTheCodeOnlyWhenTheDocumentsTransportWantsIt()
+        Dim IDKuryr = CInt(Value("INSERT INTO DOPRAVA_CIS_SeznamDoprav (NazevDopravy, DotazNa_CarovyKod) VALUES (N'Kurýr s kódem', 1); SELECT SCOPE_IDENTITY()"))
+        Dim IDDoklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, ID_Doprava) VALUES (N'FV-NL-1', getdate(), 1); SELECT SCOPE_IDENTITY()"))
+        Using F = Open()
+            Dim ID = CInt(Add(F, "Brno").Cells("ID").Value)
+            Value("UPDATE DOPRAVA_NakladoveListy SET ID_Doklad=" & IDDoklad & " WHERE ID=@ID", ID)
+            ' The document goes by a transport that wants no code: nothing is asked.
+            SelectRow(F, Search(F, Prijemce).Single())
+            Assert.Empty(Dialogs(Sub() Tool(F, "Scan_NaklListy"), Answer(DialogResult.Cancel)))
+            ' By the courier the code is asked for and saved trimmed.
+            Value("UPDATE DOKLADY SET ID_Doprava=" & IDKuryr & " WHERE ID=@ID", IDDoklad)
+            Dim Texts = Dialogs(Sub() Tool(F, "Scan_NaklListy"), Sub(Dlg)
+                                                                     Find(Of TextBox)(Dlg, "TxtKod").Text = " 4711 "
+                                                                     Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                                                                 End Sub)
+            Assert.Single(Texts)
+            Assert.Equal("4711", Value("SELECT EAN_Dynamic FROM DOPRAVA_NakladoveListy WHERE ID=@ID", ID))
         End Using
     End Sub
 End Class

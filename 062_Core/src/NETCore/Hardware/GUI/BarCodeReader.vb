@@ -5,10 +5,10 @@ Namespace NETCore.Hardware.GUI
 Public Class BarCodeReader
     Inherits Form
 
-    Private LblPopis As New Label With {.Dock = DockStyle.Top, .Height = 60}
-    Private TxtKod As New TextBox With {.Dock = DockStyle.Top}
-    Private BtnOK As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Dock = DockStyle.Right}
-    Private BtnStorno As New Button With {.Text = "Storno", .DialogResult = DialogResult.Cancel, .Dock = DockStyle.Right}
+    Private LblPopis As New Label With {.Name = "LblPopis", .Dock = DockStyle.Top, .Height = 60}
+    Private TxtKod As New TextBox With {.Name = "TxtKod", .Dock = DockStyle.Top}
+    Private BtnOK As New Button With {.Name = "BtnOK", .Text = "OK", .DialogResult = DialogResult.OK, .Dock = DockStyle.Right}
+    Private BtnStorno As New Button With {.Name = "BtnStorno", .Text = "Storno", .DialogResult = DialogResult.Cancel, .Dock = DockStyle.Right}
 
     Public Sub New()
         Text = Ixleza.Controls.TSaver.TranslateObject("Čárový kód")
