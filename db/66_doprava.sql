@@ -135,5 +135,4 @@ INSERT INTO DOPRAVA_CIS_SeznamDoprav (ID, NazevDopravy, Popis, Tisknout_Slozenku
 SET IDENTITY_INSERT DOPRAVA_CIS_SeznamDoprav OFF
 GO
 INSERT INTO DOKLADY_CiselneRady (DocumentType, Predpona, PocetMist, Posledni) VALUES (800001, N'NL', 6, 0)
-INSERT INTO DOKLADY_CiselneRady (DocumentType, Predpona, PocetMist, Posledni) VALUES (800002, N'NL', 6, 0)
 GO
