@@ -14,6 +14,7 @@ Partial Public Class CoreOld
         stText = [Default]
         Text = [Default]
         _NA = None
+        NoSort = None
     End Enum
 
     ''' <summary>Smer razeni polozek v Ciselnik.FillList.</summary>

@@ -1,11 +1,11 @@
-Namespace Setting
+Namespace Setting.UI
 ''' <summary>
 ''' Okno nastaveni programu otevrene na danem oddilu. Oddil SallaryGroups je seznam mzdovych
 ''' skupin (MZDY_CIS_Skupiny: nazvy), ktery se uklada pri zavreni okna.
 ''' </summary>
-Public Class UI
+Public Module Nastaveni
 
-    Public Shared Sub ShowSetting(ByVal Section As Enums.SectionList, ByVal Modal As Boolean)
+    Public Sub ShowSetting(ByVal Section As Enums.SectionList, ByVal Modal As Boolean)
         Dim da As New SqlDataAdapter("SELECT ID, Nazev FROM MZDY_CIS_Skupiny ORDER BY Nazev", NETCore.Database.Connection)
         da.InsertCommand = New SqlCommand("INSERT INTO MZDY_CIS_Skupiny (Nazev) VALUES (@Nazev)", da.SelectCommand.Connection)
         da.InsertCommand.Parameters.Add("@Nazev", SqlDbType.NVarChar, 100, "Nazev")
@@ -28,5 +28,5 @@ Public Class UI
         If Modal Then f.ShowDialog() : f.Dispose() Else f.Show()
     End Sub
 
-End Class
+End Module
 End Namespace

@@ -19,5 +19,7 @@ Public Enum AttachDocType
     Zamestnanec = 34
     ''' <summary>Dokumenty zamestnance (seznam souboru na jeho karte).</summary>
     ZamProc = 35
+    ''' <summary>Prilohy nakladoveho listu (DOPRAVA_NakladoveListy); seznam listu pocita prilohy druhu 9.</summary>
+    AttachDoc_Dokument_NakladovyList = 9
 End Enum
 End Namespace
