@@ -14,4 +14,8 @@ Public Class NoMainForm
     End Sub
     Public Sub SetCursor(c As Cursor) Implements Core.NETCore.UserInterface.IMainForm.SetCursor
     End Sub
+    ''' <summary>The part's window is shown on its own.</summary>
+    Public Sub AddForm(f As Ixleza.Controls.IForm) Implements Core.NETCore.UserInterface.IMainForm.AddForm
+        f.Show()
+    End Sub
 End Class

@@ -7,6 +7,7 @@ Partial Public Class ILabelEmboss
     Public Enum EmbossModeList
         UP = 0
         Down = 1
+        Emboss = UP
     End Enum
 
     Private iMode As EmbossModeList = EmbossModeList.Down

@@ -280,7 +280,7 @@ SearchStart:
                         ' With no end of production, the range runs to December of the current
                         ' year (yyyy12).
                         If ModelTo < 1 Then
-                            Dim dat As DateTime = Now()
+                            Dim dat As Date = Now()
                             ModelTo = Val(dat.Year & "12")
                         End If
                         ' Splitting on single spaces gives empty words for doubled spaces; an

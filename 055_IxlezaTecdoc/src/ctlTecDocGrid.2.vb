@@ -118,7 +118,7 @@ Partial Public Class ctlTecDocGrid
                     ' RunWorkerCompleted creates loaders only while this stays zero.
                     xRow("IsDetailLoaded") = 0
 
-                    xRow("Number") = .Number()
+                    xRow("Number") = .Number(InterfaceDefinition.Enums.PriorizedInformationSources.SystemIfExistElseTecDoc)
                     xRow("Brand") = .Brand()
                     xRow("Name") = .Name()
 

@@ -223,7 +223,7 @@ Partial Public Class ctlTecDocGrid
             request.provider = Core.Setting.SettingForTecDoc.Provider
             request.thumbFlag = True
             request.docId = Item.TechnicalInformations.TecDocImageDocumentID
-            response = Global.TecDoc.TecDocWebService.getArticleDocumentsByDocId(request)
+            response = TecDoc.TecDocWebService.getArticleDocumentsByDocId(request)
 
             Dim memstream As New MemoryStream
             Dim binwriter As New BinaryWriter(memstream)
@@ -257,7 +257,7 @@ Partial Public Class ctlTecDocGrid
             request.provider = Core.Setting.SettingForTecDoc.Provider
             request.thumbFlag = False
             request.docId = Item.TechnicalInformations.TecDocImageDocumentID
-            response = Global.TecDoc.TecDocWebService.getArticleDocumentsByDocId(request)
+            response = TecDoc.TecDocWebService.getArticleDocumentsByDocId(request)
 
             Dim memstream As New MemoryStream
             Dim binwriter As New BinaryWriter(memstream)
@@ -271,7 +271,7 @@ Partial Public Class ctlTecDocGrid
             ' backslashes removed. The extension is the text after the last "/" of the document
             ' file type. For example, part "AB/12" with type "image/jpeg" gives "AB12.jpeg". Items
             ' with the same cleaned number write to the same file.
-            Dim NewFileName As String = IO.Path.GetTempPath & Replace(Replace(Item.Number, "/", ""), "\", "") & "." & response.data.array(0).docFileType.Substring(response.data.array(0).docFileType.LastIndexOf("/") + 1)
+            Dim NewFileName As String = IO.Path.GetTempPath & Replace(Replace(Item.Number(InterfaceDefinition.Enums.PriorizedInformationSources.SystemIfExistElseTecDoc), "/", ""), "\", "") & "." & response.data.array(0).docFileType.Substring(response.data.array(0).docFileType.LastIndexOf("/") + 1)
 
             binwriter.Close()
 

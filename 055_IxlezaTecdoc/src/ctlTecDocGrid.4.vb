@@ -315,7 +315,7 @@ Partial Public Class ctlTecDocGrid
                 ' in the response is decoded.
                 q.thumbFlag = False
                 q.docId = CStr(Item.TechnicalInformations.TecDocImageDocumentID)
-                r = Global.TecDoc.TecDocWebService.getArticleDocumentsByDocId(q)
+                r = TecDoc.TecDocWebService.getArticleDocumentsByDocId(q)
 
                 Dim MS As MemoryStream = New IO.MemoryStream()
                 Dim BW As BinaryWriter = New BinaryWriter(MS)

@@ -27,11 +27,6 @@ Partial Public Class ctlTecDocGrid
     Partial Private Class TecDocDetailLoader
         Implements IDisposable
         Public Delegate Sub OnFinishEventHandler()
-        Public Event OnFinish As OnFinishEventHandler
-        Private iRow As UltraGridRow
-        Private iImage As Image
-        Private IsDisposing As Boolean
-        Private WithEvents BGRowDetails As BackgroundWorker
         Private Sub BGRowDetails_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGRowDetails.RunWorkerCompleted
             ' The completed event can still fire after Dispose, because CancelAsync only requests
             ' a stop; this check keeps the handler off the row, and OnFinish is not raised then.

@@ -30,7 +30,6 @@ Partial Public Class ctlTecDocGrid
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents IxleZaGrid1 As IxleZaGrid
     Friend WithEvents AxGridInfo1 As AXGridInfo
     Friend WithEvents UltraDataSource1 As Infragistics.Win.UltraWinDataSource.UltraDataSource
     Friend WithEvents _ctlTecDocGrid_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
@@ -42,19 +41,14 @@ Partial Public Class ctlTecDocGrid
 
     Friend WithEvents pnFilterOther As System.Windows.Forms.Panel
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
-    Friend WithEvents optFilterItems_WithConnection_OnStock As Ixleza.Controls.IStandardOption
-    Friend WithEvents optFilterItems_WithConnection As Ixleza.Controls.IStandardOption
-    Friend WithEvents optFilterItems_All As Ixleza.Controls.IStandardOption
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents btnApplyFilterOther As Ixleza.Controls.IStandardButton
     Friend WithEvents pnFilterName As System.Windows.Forms.Panel
-    Friend WithEvents lstFilterName As Ixleza.Controls.IListView
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents btnFilterNames_UnCheckAll As Ixleza.Controls.IStandardButton
     Friend WithEvents btnFilterNames_CheckAll As Ixleza.Controls.IStandardButton
     Friend WithEvents btnApplyFilterName As Ixleza.Controls.IStandardButton
     Friend WithEvents pnFilterBrands As System.Windows.Forms.Panel
-    Friend WithEvents lstFilterBrands As Ixleza.Controls.IListView
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents btnFilterBrands_UnCheckAll As Ixleza.Controls.IStandardButton
     Friend WithEvents btnFilterBrands_CheckAll As Ixleza.Controls.IStandardButton
@@ -70,11 +64,6 @@ Partial Public Class ctlTecDocGrid
 
 #Region " Kézzel adatokadogatás "
 
-    Private Loaded As Boolean
-    Private iRes As InterfaceDefinition.RALMETEC.WebCatalogResult
-    Private iImages As Collection
-    Private iConstGroupID As Integer
-    Private iSearchCode As String
 
 #End Region
 
@@ -87,8 +76,6 @@ Partial Public Class ctlTecDocGrid
     ''' from the UI thread, ProgressChanged and RunWorkerCompleted are raised back on that thread.
     ''' </summary>
     Private WithEvents bwloader As BackgroundWorker
-    Private WithEvents TecDocLoaders As TecDocLoadersHandler
 
     ' Variable to hold if a new request has occurred
-    Private iNewFillRowDetailsRequest As Boolean
 End Class

@@ -34,7 +34,7 @@ Public Class ctlTecDocImages
     Private Sub ShowImage()
         ' Each entry holds four fields separated by "/#/" and only the first, the document ID, is
         ' used. An entry of another shape leaves the current picture in place.
-        Dim tmp As Array = Split(Me.Images.TecDocImagesArr(CurrentImageIndex), "/#/")
+        Dim tmp As Array = Split(Me.Images.TecDocImages(CurrentImageIndex), "/#/")
         If tmp.Length = 4 Then
             Dim DocID As Integer = Val(tmp(0) & "")
             Dim StorageType As String = tmp(1)

@@ -151,7 +151,7 @@ Partial Public Class ctlTecDocSearchInterfaceFull
         Try
             ' The selector stays disabled so clicks cannot start other loads while the chain runs.
             Me.pnSelector.Enabled = False
-            UI.TaskShow(Me.ParentForm, "Otevírání vozidla", "Otevírání vozidla z historie hledání v katalogu TecDoc", "")
+            UserInterface.UI.TaskShow(Me.ParentForm, "Otevírání vozidla", "Otevírání vozidla z historie hledání v katalogu TecDoc", "")
             Me.LoadCarManufacturers(1, ManuID)
             Me.LoadCarModels(1, ManuID, ModelID)
             Me.LoadCarEngines(1, ManuID, ModelID, EngineID)
@@ -168,7 +168,7 @@ Partial Public Class ctlTecDocSearchInterfaceFull
             ' focus, even after a failed load.
             iLoading = False
             Me.pnSelector.Enabled = True
-            UI.TaskHide()
+            UserInterface.UI.TaskHide()
             Me.ParentForm.BringToFront()
             Me.ParentForm.Activate()
             Me.Cursor = Cursors.Default
@@ -191,8 +191,8 @@ Partial Public Class ctlTecDocSearchInterfaceFull
 
         iFormLoaded = True
 
-        SearchHistory.LoadList_SearchHistory(Me.lstHistoryByNumber, CurrentConnection.mdCurrent.User.ID, SearchHistoryType.ByNumber)
-        SearchHistory.LoadList_SearchHistory(Me.lstHistoryByCar, CurrentConnection.mdCurrent.User.ID, SearchHistoryType.ByCar)
+        Catalogs.Tecdoc.SearchHistory.LoadList_SearchHistory(Me.lstHistoryByNumber, CurrentConnection.mdCurrent.User.ID, SearchHistoryType.ByNumber)
+        Catalogs.Tecdoc.SearchHistory.LoadList_SearchHistory(Me.lstHistoryByCar, CurrentConnection.mdCurrent.User.ID, SearchHistoryType.ByCar)
         If CurrentConnection.mdCurrent.IDPartner > 0 Then
             lblZakaznik.Text = Partneri.Partner.Nazev(CurrentConnection.mdCurrent.IDPartner)
         Else

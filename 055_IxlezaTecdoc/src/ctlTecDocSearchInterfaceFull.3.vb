@@ -198,7 +198,7 @@ Partial Public Class ctlTecDocSearchInterfaceFull
             Request.linkingTargetId = IDMotorizace
             Request.linkingTargetType = "C"
             Request.childNodes = False
-            Response = TecDocWebService.getLinkedChildNodesAllLinkingTarget(Request)
+            Response = TecDoc.TecDocWebService.getLinkedChildNodesAllLinkingTarget(Request)
 
             For Each SubKategory In Response.data.array
 
@@ -274,7 +274,7 @@ Partial Public Class ctlTecDocSearchInterfaceFull
             ' The group being expanded is the parent whose children are requested.
             Request.parentNodeId = ParentNode.DataKey
 
-            Response = TecDocWebService.getLinkedChildNodesAllLinkingTarget(Request)
+            Response = TecDoc.TecDocWebService.getLinkedChildNodesAllLinkingTarget(Request)
 
             SubKategory = New TecDocProxy.ChildNodesAllLinkingTarget2Record
 

@@ -260,9 +260,9 @@ Partial Public Class ctlTecDocSearchInterfaceFull
                 ' Disable controll
                 pnSelector.Enabled = False
                 ' The progress window is hidden in Finally, so it also closes if loading fails.
-                UI.TaskShow(Me.ParentForm, "Otevírání vozidla", "Otevírání vozidla z historie hledání v katalogu TecDoc", "")
+                Core.NETCore.UserInterface.UI.TaskShow(Me.ParentForm, "Otevírání vozidla", "Otevírání vozidla z historie hledání v katalogu TecDoc", "")
                 ' Get the history item
-                Dim hItem As SearchHistory.SearchHistoryItem = SearchHistory.GetHistoryItem(CInt(Val(e.Item.Key)))
+                Dim hItem As Core.NETCore.Catalogs.Tecdoc.SearchHistory.SearchHistoryItem = Core.NETCore.Catalogs.Tecdoc.SearchHistory.GetHistoryItem(CInt(Val(e.Item.Key)))
                 LoadCarManufacturers(hItem.CarTypeID, hItem.CarManuID)
                 LoadCarModels(hItem.CarTypeID, hItem.CarManuID, hItem.CarModelID)
                 LoadCarEngines(hItem.CarTypeID, hItem.CarManuID, hItem.CarModelID, hItem.CarEngineID)
@@ -275,7 +275,7 @@ Partial Public Class ctlTecDocSearchInterfaceFull
         Finally
             Me.iLoading = False
             pnSelector.Enabled = True
-            UI.TaskHide()
+            Core.NETCore.UserInterface.UI.TaskHide()
         End Try
     End Sub
 

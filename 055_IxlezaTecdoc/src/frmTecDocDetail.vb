@@ -1,6 +1,6 @@
 Option Strict On
 Imports Ixleza.Controls
-Imports Ixleza.Core.NETCore.Catalogs.Tecdoc.TecDocInterface
+Imports Core.NETCore.Catalogs.Tecdoc.TecDocInterface
 Imports InterfaceDefinition.RALMETEC
 
 Public Class frmTecDocDetail

@@ -59,6 +59,7 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Public Property ItemAreaAppearance As New Appearance
         Public Property EditAppearance As New Appearance
         Public Property CheckedAppearance As New Appearance
+        Public Property SelectedHeaderAppearance As New Appearance
     End Class
     Public Class GroupSettings
         Public Property AllowDrag As DefaultableBoolean
@@ -68,6 +69,7 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Public Property BorderStyleItemArea As UIElementBorderStyle
         Public Property ShowExpansionIndicator As DefaultableBoolean
         Public Property Style As GroupStyle
+        Public Property Tag As Object
         Public Property HeaderButtonStyle As UIElementButtonStyle
         Public Property HotTracking As DefaultableBoolean
         Public Property ContainerHeight As Integer
@@ -388,6 +390,19 @@ Namespace Infragistics.Win.UltraWinExplorerBar
                 SelectedNode = value
             End Set
         End Property
+        Public Event ActiveGroupChanged As EventHandler(Of GroupEventArgs)
+        ''' <summary>The group last activated; setting it raises ActiveGroupChanged.</summary>
+        Public Property ActiveGroup As UltraExplorerBarGroup
+            Get
+                Return iActiveGroup
+            End Get
+            Set(value As UltraExplorerBarGroup)
+                If value Is iActiveGroup Then Return
+                iActiveGroup = value
+                If value IsNot Nothing Then RaiseEvent ActiveGroupChanged(Me, New GroupEventArgs(value))
+            End Set
+        End Property
+        Private iActiveGroup As UltraExplorerBarGroup
         Public Function ItemFromPoint(p As Point) As UltraExplorerBarItem
             Return TryCast(GetNodeAt(p), UltraExplorerBarItem)
         End Function

@@ -57,6 +57,7 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Enum HeaderClickAction
         [Default] = 0 : [Select] : SortSingle : SortMulti : ExternalSortSingle : ExternalSortMulti
         SortMultiSelectExtended
+        SelectExclusive
     End Enum
     Public Enum RowSizing
         [Default] = 0 : Fixed : Free : AutoFixed : AutoFree : Sychronized
@@ -89,6 +90,7 @@ Namespace Infragistics.Win.UltraWinGrid
         [Default] = 0 : Edit : EditButton : CheckBox : DropDown : DropDownList : DropDownValidate : Button : DropDownCalendar : [Date] : DateTime : Time : [Integer] : [Double] : Currency : URL : Image
         CurrencyNonNegative
         TextBox
+        NoEdit
     End Enum
     Public Enum SortIndicator
         [Default] = 0 : None : Ascending : Descending : Disabled
@@ -101,6 +103,8 @@ Namespace Infragistics.Win.UltraWinGrid
         ExpandAll
         ToggleCellSel
         ToggleEditMode
+        NextRowByTabSequence
+        PrevRowByTabSequence
     End Enum
     Public Enum SummaryType
         Average = 0 : Count : Formula : Maximum : Minimum : Sum : Custom
@@ -403,8 +407,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property Key As String
         Public Property Index As Integer
         Public ReadOnly Property ParentIndex As Integer
-        Friend Layout As UltraGridLayout
+        Public Layout As UltraGridLayout
         Friend Bound As Boolean
+        ''' <summary>Column groups (headers over several columns); kept as settings only.</summary>
+        Public ReadOnly Property Groups As New UltraGridGroupsCollection
         Public ReadOnly Property Columns As ColumnsCollection
         Public ReadOnly Property Override As New UltraGridOverride
         Public Property UseRowLayout As Boolean
@@ -542,6 +548,9 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property PreferredCellSize As Size
         Public Property PreferredLabelSize As Size
         Public Property LabelPosition As Integer
+        Public Property AllowCellSizing As RowLayoutSizing
+        Public Property MinimumCellSize As Size
+        Public Property MinimumLabelSize As Size
     End Class
 
     ''' <summary>A column of a band; its settings go onto the DataGridView column that shows it.</summary>
@@ -574,6 +583,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property DefaultCellValue As String
         Public Property LockedWidth As Boolean
         Public Property ProportionalResize As Boolean
+        Public Property Group As UltraGridGroup
         Public Sub New(key As String)
             Me.Key = key
             Header = New ColumnHeader With {.Column_ = Me}
@@ -996,6 +1006,21 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub Refresh()
             Grid.InvalidateRow(Shown.Index)
         End Sub
+        ''' <summary>The appearance of all the row's cells (the row's own appearance).</summary>
+        Public ReadOnly Property CellAppearance As Appearance
+            Get
+                Return Appearance
+            End Get
+        End Property
+        ''' <summary>True once the row is no longer shown by a grid.</summary>
+        Public ReadOnly Property Disposed As Boolean
+            Get
+                Return Shown.DataGridView Is Nothing
+            End Get
+        End Property
+        Public Sub PerformAutoSize()
+            If Not Disposed Then Grid.AutoResizeRow(Shown.Index)
+        End Sub
         Public Sub Refresh(action As Object)
             If TypeOf action Is RefreshRow AndAlso CType(action, RefreshRow) = RefreshRow.FireInitializeRow Then Grid.FireInitializeRow(Me)
             Refresh()
@@ -1063,6 +1088,9 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return DataRows.Cast(Of Object).ToArray
             End Get
         End Property
+        Public Sub Refresh(action As Object, fireInitializeRow As Boolean)
+            Refresh(If(fireInitializeRow, RefreshRow.FireInitializeRow, action))
+        End Sub
         Public Sub Refresh(action As Object)
             If TypeOf action Is RefreshRow AndAlso CType(action, RefreshRow) = RefreshRow.FireInitializeRow Then
                 For Each r In DataRows.ToList
@@ -1076,7 +1104,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub CollapseAll(recursive As Boolean)
         End Sub
         Public Function GetEnumerator() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
-            Return DataRows.ToList.GetEnumerator
+            Return New RowEnumerator(DataRows.ToList)
         End Function
         Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
             Return GetEnumerator()
@@ -1504,8 +1532,8 @@ Namespace Infragistics.Win.UltraWinGrid
                 Case UltraGridAction.EnterEditMode : Return BeginEdit(True)
                 Case UltraGridAction.ExitEditMode : Return EndEdit()
                 Case UltraGridAction.CommitRow : Return EndEdit()
-                Case UltraGridAction.AboveCell, UltraGridAction.PrevRow : Return MoveRow(-1)
-                Case UltraGridAction.BelowCell, UltraGridAction.NextRow : Return MoveRow(1)
+                Case UltraGridAction.AboveCell, UltraGridAction.PrevRow, UltraGridAction.PrevRowByTabSequence : Return MoveRow(-1)
+                Case UltraGridAction.BelowCell, UltraGridAction.NextRow, UltraGridAction.NextRowByTabSequence : Return MoveRow(1)
                 Case UltraGridAction.FirstRowInBand, UltraGridAction.FirstRowInGrid
                     Dim r = Rows.VisibleRows.FirstOrDefault
                     Return r IsNot Nothing AndAlso r.Activate

@@ -40,6 +40,9 @@ Namespace Infragistics.Win.UltraWinListView
             MyBase.Clear()
             Owner.Groups.Clear()
         End Sub
+        Public Overloads Function Exists(key As String) As Boolean
+            Return Item(key) IsNot Nothing
+        End Function
     End Class
 
     Partial Public Class UltraListView
@@ -95,5 +98,11 @@ Namespace Infragistics.Win.UltraWinTree
     Public Class Override
         Inherits NodeOverride
         Public Property HotTrackingNodeAppearance As New Appearance
+        Public Property BorderStyleNode As UIElementBorderStyle
+        Public Property MaxLabelHeight As Integer
+        Public Property NodeSpacingAfter As Integer
+        Public Property NodeSpacingBefore As Integer
+        Public Property ReserveImageSpace As DefaultableBoolean
+        Public Property SelectionType As SelectType
     End Class
 End Namespace

@@ -233,6 +233,9 @@ Namespace Infragistics.Win.UltraWinTree
         Public Sub BringIntoView()
             EnsureVisible()
         End Sub
+        Public Sub BringIntoView(ByVal allowScrollingToTop As Boolean)
+            EnsureVisible()
+        End Sub
         ''' <summary>Edits the node's text in place; the tree allows it for this edit.</summary>
         Public Shadows Sub BeginEdit()
             If TreeView IsNot Nothing Then TreeView.LabelEdit = True
@@ -418,6 +421,11 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows Event AfterSelect As EventHandler(Of SelectEventArgs)
         Public Shadows Event BeforeExpand As EventHandler(Of CancelableNodeEventArgs)
         Public Shadows Event AfterLabelEdit As EventHandler(Of NodeEventArgs)
+        Public Shadows Event AfterExpand As EventHandler(Of NodeEventArgs)
+        Protected Overrides Sub OnAfterExpand(e As TreeViewEventArgs)
+            MyBase.OnAfterExpand(e)
+            RaiseEvent AfterExpand(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
+        End Sub
         ''' <summary>The selected node, or none.</summary>
         Public ReadOnly Property SelectedNodes As List(Of UltraTreeNode)
             Get
@@ -539,6 +547,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property SubItemAppearance As New Appearance
     End Class
     Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
+        Public Property ItemAppearance As New Appearance
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
         Public Sub New()
@@ -597,6 +606,9 @@ Namespace Infragistics.Win.UltraWinListView
         Inherits ListViewItem
         Public Sub New()
             SubItems = New SubItemsCollection(Me)
+        End Sub
+        Public Sub BringIntoView()
+            EnsureVisible()
         End Sub
         Public Shadows ReadOnly Property SubItems As SubItemsCollection
         ''' <summary>The item's check box (Checked of the ListViewItem).</summary>
@@ -714,6 +726,12 @@ Namespace Infragistics.Win.UltraWinListView
     Public Class ItemSelectionChangingEventArgs : Inherits CancelEventArgs
     End Class
     Public Class ItemSelectionChangedEventArgs : Inherits EventArgs
+        Public Sub New()
+        End Sub
+        Public Sub New(selectedItems As SelectedItemsCollection)
+            Me.SelectedItems = selectedItems
+        End Sub
+        Public ReadOnly Property SelectedItems As SelectedItemsCollection
     End Class
     Public Class ItemCheckStateChangingEventArgs : Inherits CancelEventArgs
         Public Sub New(item As UltraListViewItem, newValue As CheckState)
@@ -848,7 +866,7 @@ Namespace Infragistics.Win.UltraWinListView
         Protected Overrides Sub OnItemSelectionChanged(e As ListViewItemSelectionChangedEventArgs)
             RaiseEvent ItemSelectionChanging(Me, New ItemSelectionChangingEventArgs)
             MyBase.OnItemSelectionChanged(e)
-            RaiseEvent ItemSelectionChanged(Me, New ItemSelectionChangedEventArgs)
+            RaiseEvent ItemSelectionChanged(Me, New ItemSelectionChangedEventArgs(SelectedItems))
         End Sub
         Protected Overrides Sub OnItemCheck(e As ItemCheckEventArgs)
             Dim a As New ItemCheckStateChangingEventArgs(CType(MyBase.Items(e.Index), UltraListViewItem), e.NewValue)

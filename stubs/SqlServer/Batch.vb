@@ -43,7 +43,7 @@ Public Class BatchParser
     Private Shared ReadOnly StartWords As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "SELECT", "INSERT", "UPDATE", "DELETE", "DECLARE", "SET", "IF", "ELSE", "BEGIN", "END", "WHILE", "PRINT", "RETURN",
         "EXEC", "EXECUTE", "CREATE", "DROP", "ALTER", "TRUNCATE", "COMMIT", "ROLLBACK", "MERGE", "RAISERROR", "BREAK",
-        "CONTINUE", "WITH", "USE", "SAVE", "GRANT", "THROW", "GO"}
+        "CONTINUE", "WITH", "USE", "SAVE", "GRANT", "THROW", "GO", "DBCC"}
 
     Public Sub New(toks As List(Of Token))
         Tl = toks

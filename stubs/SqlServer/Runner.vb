@@ -159,6 +159,7 @@ Public Class Runner
                     Execute("savepoint " & """" & toks(2).Value.ToLowerInvariant() & """", Nothing, False)
                 End If
             Case "PRINT", "USE", "GO", "GRANT"
+            Case "DBCC" ' index and consistency maintenance (DBREINDEX ...): PostgreSQL keeps its own indexes
             Case "RETURN" : Throw New ReturnSignal()
             Case "BREAK" : Throw New BreakSignal()
             Case "CONTINUE"

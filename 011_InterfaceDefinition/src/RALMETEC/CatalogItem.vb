@@ -230,6 +230,7 @@ Public Class CatalogItem
     _Default = -1      ' take a setting from catalog or group
     ReturnWithConfirmation = 1   ' vratka vyzaduje souhlas vedouciho skladu, presto muze probehnout
     ReturnNotAllowed = 3   ' vratka neni povolena     
+    _NA = _Default
   End Enum
   ''' <summary>
   ''' Moznost zobrazeni definovaa v tabulce USER_SETTINGS

@@ -125,6 +125,13 @@ Namespace RALMETEC
         Fulltext = 11
         AllstarOE_OR_AllstarCode = 98
         TecDoc_Number_OR_System_Number = 99
+        ' Jmena, pod kterymi historii hledani pise a cte katalog TecDoc (055).
+        ByCar = TecDoc_Application
+        ByNumber = TecDoc_Number
+        ByPartner = 12
+        ByCarManu = 13
+        ByCarType = 14
+        _ByTechParameters = 97 ' ByCarManu nebo ByCarType
     End Enum
 
     ''' <summary>

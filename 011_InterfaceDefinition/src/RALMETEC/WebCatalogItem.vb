@@ -138,6 +138,9 @@ Namespace RALMETEC
             GeneiTop = 999 ' polozka z novehoTopSetu
             BARCODE = 1000
             Cizi = 9 ' polozka mimo systemovy katalog; Kod_Skupiny nese kod produktu
+            CatalogElement = System ' technicke parametry ze systemoveho katalogu (055)
+            SearcherGrid = System ' polozka z mrizky vyhledavani (055)
+            Carr = TecDoc ' polozka z hledani TecDoc podle vozidla (055)
         End Enum
 #End Region
 
@@ -318,7 +321,7 @@ Namespace RALMETEC
         ''' untrimmed. For SystemCross the catalogue name wins over the cross name, the reverse of
         ''' Number and Brand.
         ''' </summary>
-        Public ReadOnly Property Name(ByVal Type As Enums.PriorizedInformationSources) As String
+        Public ReadOnly Property Name(Optional ByVal Type As Enums.PriorizedInformationSources = Enums.PriorizedInformationSources.SystemIfExistElseTecDoc) As String
             Get
                 Select Case iItemSourceType
                     Case WebCatalogItemSourceType.TecDoc

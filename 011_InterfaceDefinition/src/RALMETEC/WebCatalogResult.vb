@@ -19,6 +19,10 @@ Namespace RALMETEC
       _none = -1
       Ascending = 1
       Descending = 2
+      ' Jmena, pod kterymi radi katalog TecDoc (055): vzestupne, klic urci rezim.
+      Number = Ascending
+      Brand = Ascending
+      ByArticleCodeCustomOEF = Ascending
     End Enum
 
     ''' <summary>
@@ -45,6 +49,12 @@ Namespace RALMETEC
       Znacka_Sklad = 93
       VazbaSystemu_StavSkladu_Cena = 94
       VazbaSystemu_StavSkladu = 95
+      ' Jmena, pod kterymi radi katalog TecDoc (055).
+      Alfanumeric = KodTecDoc
+      Name = Nazev
+      Group = Vychozi
+      Relevance = Vychozi
+      Without_Constraint = Vychozi
     End Enum
 
     'OLDies
@@ -860,6 +870,14 @@ Namespace RALMETEC
         Item.Filtered = True
         iList.Add(Item.ID, Item)
       Next
+    End Sub
+
+    Public Sub Sort(ByVal Order As WebCatalogItemSortOrder, ByVal Mode As WebCatalogItemSortMode, ByVal cf As WEB2Configuration, ByVal favoredAsPrioritized As Boolean)
+      Sort(Order, Mode, cf, favoredAsPrioritized, Nothing)
+    End Sub
+
+    Public Sub Sort(ByVal Order As WebCatalogItemSortOrder, ByVal Mode As WebCatalogItemSortMode, ByVal cf As WEB2Configuration, ByVal moc As Boolean, ByVal stockSetting As StockViewSetting, ByVal userStockID As Integer, ByVal code As String)
+      Sort(Order, Mode, cf, moc, stockSetting, userStockID, code, String.Empty, False, Nothing)
     End Sub
 
     Public Sub Sort(ByVal Order As WebCatalogItemSortOrder, ByVal Mode As WebCatalogItemSortMode, ByVal cf As WEB2Configuration, ByVal favoredAsPrioritized As Boolean, ByVal selectedBrands As List(Of Integer))

@@ -3,6 +3,10 @@ Namespace Enums
 ''' Stav aplikace, ktery drzi CoreProperties.CoreInfo.State.
 ''' </summary>
 Public Enum SystemState
+    ''' <summary>Stav neni znam (navrhar).</summary>
+    Unknown = -1
+    ''' <summary>Bez pripojenych dat.</summary>
+    NoData = 3
     AP_STARTING = 0
     AP_WORKING = 1
     AP_ENDING = 2

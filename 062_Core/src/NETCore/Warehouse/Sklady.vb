@@ -13,5 +13,16 @@ Public Class Sklady
             Return Strediska.Stredisko.NazevZaznamu("SELECT Number, Name FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", "Name", ID, SCislem)
         End Get
     End Property
+
+    ''' <summary>
+    ''' Zobrazeni stavu skladu v katalogu (e-shop, TecDoc): hlavnim skladem je sklad aktualni relace.
+    ''' </summary>
+    Public Shared ReadOnly Property EshopStockConfiguration As InterfaceDefinition.StockViewSetting
+        Get
+            Dim S As New InterfaceDefinition.StockViewSetting(True)
+            S.HlavniSkladID = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad
+            Return S
+        End Get
+    End Property
 End Class
 End Namespace

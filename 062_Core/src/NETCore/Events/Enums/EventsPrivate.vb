@@ -9,5 +9,7 @@ Public Enum EventsPrivate
     MessageRead = 4
     RefreshComunicator = 5
     ShowEditContactList = 6
+    ''' <summary>Zmena zalozky hlavniho okna (napr. jiny zakaznik v popredi).</summary>
+    SystemEventsTabChanged = 7
 End Enum
 End Namespace

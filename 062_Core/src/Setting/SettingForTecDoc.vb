@@ -1,0 +1,56 @@
+Namespace Setting
+''' <summary>
+''' Nastaveni katalogu TecDoc (055): poskytovatel, jazyk, zeme a skupina zemi dotazu, vlastni adresa
+''' sluzby katalogu (prazdna = vychozi) a pouziti katalogu uvnitr systemu.
+''' Radky Z_SYSTEM_GLOBAL_SETTING 100002001 az 100002006.
+''' </summary>
+Public Class SettingForTecDoc
+    Public Shared ReadOnly Property Provider() As Integer
+        Get
+            Return CInt(Val(Value(100002001, "0")))
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property Lang() As String
+        Get
+            Return Value(100002002, "cz")
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property Country() As String
+        Get
+            Return Value(100002003, "cz")
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property CountryGroup() As String
+        Get
+            Return Value(100002004, "")
+        End Get
+    End Property
+
+    ''' <summary>Adresa sluzby katalogu; prazdna znamena vychozi koncovy bod.</summary>
+    Public Shared ReadOnly Property IxlezaCustomURL() As String
+        Get
+            Return Value(100002005, "")
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property UseTecDocInsideInformationSystem() As Boolean
+        Get
+            Return Val(Value(100002006, "1")) = 1
+        End Get
+    End Property
+
+    Private Shared Function Value(ByVal SetID As Integer, ByVal DefaultValue As String) As String
+        Core.[Shared].Service.VerifySetID(SetID, DefaultValue)
+        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@ID", SetID)
+            Return Trim(Cmd.ExecuteScalar & "")
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
+End Class
+End Namespace
