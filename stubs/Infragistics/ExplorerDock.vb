@@ -319,6 +319,12 @@ Namespace Infragistics.Win.UltraWinExplorerBar
 
     Public Class UltraExplorerBar
         Inherits TreeView
+        Implements ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Public Event ItemClick As EventHandler(Of ItemEventArgs)
         Public Event ItemAdded As EventHandler(Of ItemEventArgs)
         Public Event ItemRemoved As EventHandler(Of ItemEventArgs)

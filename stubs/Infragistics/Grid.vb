@@ -1015,7 +1015,8 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>True once the row is no longer shown by a grid.</summary>
         Public ReadOnly Property Disposed As Boolean
             Get
-                Return Shown.DataGridView Is Nothing
+                If Shown.DataGridView Is Nothing OrElse Shown.Index < 0 OrElse Shown.Index >= Grid.BaseRows.Count Then Return True
+                Return Grid.BaseRows(Shown.Index) IsNot Shown
             End Get
         End Property
         Public Sub PerformAutoSize()

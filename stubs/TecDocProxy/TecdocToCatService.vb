@@ -31,7 +31,12 @@ Namespace Core.TecDocProxy
             Try
                 Dim Cmd As New SqlCommand(Sql, Cn)
                 For i As Integer = 0 To Values.Length - 1
-                    Cmd.Parameters.AddWithValue("@p" & i, If(Values(i), DBNull.Value))
+                    ' A missing value is a missing number (an ID the request leaves out).
+                    If Values(i) Is Nothing Then
+                        Cmd.Parameters.Add("@p" & i, SqlDbType.BigInt).Value = DBNull.Value
+                    Else
+                        Cmd.Parameters.AddWithValue("@p" & i, Values(i))
+                    End If
                 Next
                 Dim T As New DataTable
                 T.Load(Cmd.ExecuteReader())

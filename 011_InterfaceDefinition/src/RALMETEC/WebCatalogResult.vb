@@ -50,7 +50,7 @@ Namespace RALMETEC
       VazbaSystemu_StavSkladu_Cena = 94
       VazbaSystemu_StavSkladu = 95
       ' Jmena, pod kterymi radi katalog TecDoc (055).
-      Alfanumeric = KodTecDoc
+      Alfanumeric = VazbaSystemu_KodTecDoc
       Name = Nazev
       Group = Vychozi
       Relevance = Vychozi

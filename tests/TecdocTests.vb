@@ -1,0 +1,104 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinEditors
+Imports Infragistics.Win.UltraWinGrid
+Imports Infragistics.Win.UltraWinListView
+
+''' <summary>
+''' Menu key TACDOC_SEARCH (Ixleza.Tecdoc.TecDoc.ShowDefaultTecDocInterface) through 055's own
+''' screens on the SQL Server stand-in, whose TECDOC_* tables hold the stand-in catalogue
+''' (db/65_tecdoc.sql, read by stubs/TecDocProxy): NF 101 (NORDFILTR) and AD 7744 (AUTODIL-CZ)
+''' share the OE number 03L 115 562.
+''' </summary>
+<Collection("Start")>
+Public Class TecdocTests
+    Implements IDisposable
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.Catalogs.Tecdoc.TecDocInterface.SetNew(Ixleza.Tecdoc.PCL.GetNew)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM TECDOC_SearchHistory WHERE ID_User=@ID", 1)
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt IN (SELECT ID FROM SKLAD_Produkty WHERE Kod_Zbozi=N'OF-NF101'); DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'OF-NF101'")
+    End Sub
+
+    ''' <summary>Opens the screen as MainForm's RunModuleInternal does for TACDOC_SEARCH.</summary>
+    Private Shared Function Open() As Form
+        Dim F = Ixleza.Tecdoc.TecDoc.ShowDefaultTecDocInterface()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    ''' <summary>Picks the kind of number, types the number and presses the box's Find button.</summary>
+    Private Shared Function SearchNumber(F As Form, Kind As String, Number As String) As UltraGrid
+        Find(Of RadioButton)(F, Kind).Checked = True
+        Dim Txt = Find(Of UltraTextEditor)(F, "txtOemCislo")
+        Txt.Text = Number
+        Txt.OnEditorButtonClick(Txt.ButtonsRight("Find"))
+        Application.DoEvents()
+        Return Find(Of UltraGrid)(F, "IxleZaGrid1")
+    End Function
+
+    Private Shared Function Numbers(Grd As UltraGrid) As String()
+        Return Grd.Rows.Cast(Of UltraGridRow).Select(Function(r) CStr(r.Cells("Number").Value)).OrderBy(Function(n) n).ToArray
+    End Function
+
+    <Fact>
+    Public Sub Search_FindsTheCataloguesArticleByItsNumber()
+        Using F = Open()
+            Dim Row = SearchNumber(F, "optAnyNumber", "NF101").Rows.Cast(Of UltraGridRow).Single()
+            Assert.Equal("NF 101", Row.Cells("Number").Value)
+            Assert.Equal("NORDFILTR", Row.Cells("Brand").Value)
+            Assert.Equal("Olejový filtr", Row.Cells("Name").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Search_TheKindOfNumberDecidesWhichNumbersAreSearched()
+        Using F = Open()
+            Assert.Equal({"AD 7744", "NF 101"}, Numbers(SearchNumber(F, "optOENumber", "03L 115-562")))
+            Assert.Empty(Numbers(SearchNumber(F, "optArticleNumber", "03L115562")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BrandFilter_LeavesOnlyTheCheckedBrands()
+        Using F = Open()
+            Dim Grd = SearchNumber(F, "optOENumber", "03L115562")
+            Dim Brands = Find(Of UltraListView)(F, "lstFilterBrands")
+            Brands.Items.Cast(Of UltraListViewItem).Single(Function(i) CStr(i.Value) = "AUTODIL-CZ").CheckState = CheckState.Unchecked
+            Find(Of Button)(F, "btnApplyFilterBrand").PerformClick()
+            Application.DoEvents()
+            Assert.Equal({"NF 101"}, Numbers(Grd))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Pairing_TakesTheShopsGroupWithTheSameRawNumberAndBrand()
+        Dim IDSkupina = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, TecDoc_Kod_Pair, TecDoc_BrandID, TecDoc_BrandName) VALUES (N'OF-NF101', 1, N'NF101', 9001, N'NORDFILTR'); SELECT SCOPE_IDENTITY()"))
+        Dim IDProdukt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent, ID_Level) VALUES (N'OF-NF101', @ID, 2); SELECT SCOPE_IDENTITY()", IDSkupina))
+        Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, MJ_Rezervace) VALUES (1, @ID, 6, 1)", IDProdukt)
+        Dim Found = Ixleza.Tecdoc.TecDocSearchEngine.TecDocSearchByCode("03L115562", 1, False, "", New List(Of Integer))
+        Dim Stock As New InterfaceDefinition.StockViewSetting(True) With {.HlavniSkladID = 1}
+        Dim Items = Ixleza.Tecdoc.TecDocSearchEngine.TecDocResultToWebCatalogResult(Found.ResultSet, Stock, True, 0, 0, New InterfaceDefinition.UserSettingClass, InterfaceDefinition.RALMETEC.WebCatalogItem.WebCatalogItemSourceType.TecDoc).Items.Values
+        ' NF 101 of NORDFILTR is the group's (its number without the space, its brand); the stock
+        ' offered is the warehouse's less what is reserved. AD 7744 has no group.
+        Dim Paired = Items.Single(Function(i) i.CatalogItem.IDSkupina = IDSkupina)
+        Assert.Equal("NF 101", Paired.TecDocItem.ArticleNo)
+        Assert.Equal(5.0, CDbl(Paired.CatalogItem.StavySkladu.Sklad_Hlavni_Dispozice))
+        Assert.False(Items.Single(Function(i) i.TecDocItem.ArticleNo = "AD 7744").CatalogItem.Valid)
+    End Sub
+
+    <Fact>
+    Public Sub Search_IsKeptInTheUsersHistory()
+        Using F = Open()
+            SearchNumber(F, "optAnyNumber", "NF101")
+            SearchNumber(F, "optAnyNumber", "AD 7744")
+            Dim History = Find(Of UltraListView)(F, "lstHistoryByNumber")
+            Assert.Equal({"AD 7744", "NF101"}, History.Items.Cast(Of UltraListViewItem).Select(Function(i) i.Text).ToArray)
+        End Using
+    End Sub
+End Class
