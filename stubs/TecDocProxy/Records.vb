@@ -7,7 +7,6 @@ Namespace Core.TecDocProxy
         Public Property lang As String
         Public Property searchExact As Boolean
         Public Property provider As Integer
-        Public Property sortType As Integer
         Public Property articleNumber As String
         Public Property brandno As System.Nullable(Of Long)
         Public Property genericArticleId As System.Nullable(Of Long)
@@ -28,34 +27,7 @@ Namespace Core.TecDocProxy
     End Class
     Public Class ArticleDirectSearchAllNumbersResponse
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As ArticleDirectSearchAllNumbersRecordSeq
-    End Class
-    Public Class ArticleDirectSearchById2Record
-        Public Property hasOEN As System.Nullable(Of Boolean)
-        Public Property packingUnit As System.Nullable(Of Integer)
-        Public Property quantityPerPackingUnit As System.Nullable(Of Integer)
-        Public Property hasPartList As System.Nullable(Of Boolean)
-        Public Property hasMarkLink As System.Nullable(Of Boolean)
-        Public Property genericArticleId As System.Nullable(Of Long)
-        Public Property brandName As String
-        Public Property brandNo As System.Nullable(Of Long)
-        Public Property hasMotorLink As System.Nullable(Of Boolean)
-        Public Property hasLessDiscount As System.Nullable(Of Boolean)
-        Public Property hasVehicleLink As System.Nullable(Of Boolean)
-        Public Property hasAppendage As System.Nullable(Of Boolean)
-        Public Property articleId As System.Nullable(Of Long)
-        Public Property hasCsGraphics As System.Nullable(Of Boolean)
-        Public Property hasAxleLink As System.Nullable(Of Boolean)
-        Public Property articleNo As String
-        Public Property hasUsage As System.Nullable(Of Boolean)
-        Public Property hasPrices As System.Nullable(Of Boolean)
-        Public Property hasSecurityInfo As System.Nullable(Of Boolean)
-        Public Property articleName As String
-        Public Property articleState As System.Nullable(Of Long)
-        Public Property hasDocuments As System.Nullable(Of Boolean)
-        Public Property articleStateName As String
-        Public Property articleAddName As String
     End Class
     Public Class ArticleDocumentsByDocIdRecord
         Public Property docId As String
@@ -73,13 +45,10 @@ Namespace Core.TecDocProxy
     End Class
     Public Class ArticleDocumentsByDocIdResponse
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As ArticleDocumentsByDocIdRecordSeq
     End Class
     Public Class ArticleDocumentsRecord
         Public Property docFileName As String
-        Public Property docLinkId As System.Nullable(Of Long)
-        Public Property docText As String
         Public Property docTypeId As System.Nullable(Of Long)
         Public Property docId As String
         Public Property docTypeName As String
@@ -115,7 +84,6 @@ Namespace Core.TecDocProxy
         Public Property brandNo As LongList
         Public Property country As String
         Public Property lang As String
-        Public Property sort As Integer
         Public Property assemblyGroupNodeId As Long
         Public Property linkingTargetId As System.Nullable(Of Long)
         Public Property provider As Integer
@@ -124,7 +92,6 @@ Namespace Core.TecDocProxy
     End Class
     Public Class ArticleIds2Response
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As ArticleIds2RecordSeq
     End Class
     Public Class ArticleLinkedAllLinkingTarget2Request
@@ -152,7 +119,6 @@ Namespace Core.TecDocProxy
     End Class
     Public Class ArticleLinkedAllLinkingTargetManufacturerResponse
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As ArticleLinkedAllLinkingTargetManufacturerRecordSeq
     End Class
     Public Class ArticleLinkedAllLinkingTargetRecord
@@ -166,16 +132,11 @@ Namespace Core.TecDocProxy
     End Class
     Public Class ArticleLinkedAllLinkingTargetResponse
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As ArticleLinkedAllLinkingTargetRecordSeq
     End Class
     Public Class ArticleLinkedAllLinkingTargetsByIds2Record
         Public Property articleLinkId As Long
-        Public Property linkedAxles As AxleByIdRecordSeq
-        Public Property linkedArticleImmediateAttributs As ImmediateAttributsLinkedElementsRecordSeq
-        Public Property linkedMarks As MarkByIdRecordSeq
         Public Property linkingTargetId As Long
-        Public Property linkedMotors As ArticleLinkedMotorsByIdRecordSeq
         Public Property linkedVehicles As ArticleLinkedVehiclesByIdRecordSeq
     End Class
     Public Class ArticleLinkedAllLinkingTargetsByIds2RecordSeq
@@ -193,40 +154,18 @@ Namespace Core.TecDocProxy
     End Class
     Public Class ArticleLinkedAllLinkingTargetsByIds2Response
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As ArticleLinkedAllLinkingTargetsByIds2RecordSeq
-    End Class
-    Public Class ArticleLinkedMotorsByIdRecord
-        Public Property motorId As System.Nullable(Of Long)
-        Public Property assembledTo As String
-        Public Property assembledFrom As String
-        Public Property cylinder As System.Nullable(Of Integer)
-        Public Property motorCode As String
-        Public Property manuId As System.Nullable(Of Long)
-        Public Property cylinderCapacity As System.Nullable(Of Integer)
-        Public Property manuDesc As String
-        Public Property powerKw As System.Nullable(Of Integer)
-        Public Property powerHp As System.Nullable(Of Integer)
-    End Class
-    Public Class ArticleLinkedMotorsByIdRecordSeq
-        Public Property empty As Boolean
-        Public Property array As ArticleLinkedMotorsByIdRecord()
     End Class
     Public Class ArticleLinkedVehiclesByIdRecord
         Public Property yearOfConstructionTo As System.Nullable(Of Integer)
-        Public Property assembledFrom As String
         Public Property powerHpTo As System.Nullable(Of Integer)
         Public Property powerHpFrom As System.Nullable(Of Integer)
         Public Property modelDesc As String
-        Public Property tonnage As System.Nullable(Of Integer)
         Public Property powerKwTo As System.Nullable(Of Integer)
-        Public Property assembledTo As String
         Public Property carDesc As String
-        Public Property constructionType As String
         Public Property modelId As System.Nullable(Of Long)
         Public Property powerKwFrom As System.Nullable(Of Integer)
         Public Property manuId As System.Nullable(Of Long)
-        Public Property axisConfiguration As String
         Public Property cylinderCapacity As System.Nullable(Of Integer)
         Public Property carId As System.Nullable(Of Long)
         Public Property yearOfConstructionFrom As System.Nullable(Of Integer)
@@ -237,7 +176,6 @@ Namespace Core.TecDocProxy
         Public Property array As ArticleLinkedVehiclesByIdRecord()
     End Class
     Public Class ArticleOENumbersRecord
-        Public Property sortNumber As System.Nullable(Of Integer)
         Public Property blockNumber As System.Nullable(Of Integer)
         Public Property brandName As String
         Public Property oeNumber As String
@@ -247,29 +185,16 @@ Namespace Core.TecDocProxy
         Public Property array As ArticleOENumbersRecord()
     End Class
     Public Class ArticlePartList2Record
-        Public Property hasOEN As System.Nullable(Of Boolean)
-        Public Property partId As System.Nullable(Of Long)
-        Public Property packingUnit As System.Nullable(Of Integer)
-        Public Property quantityPerPackingUnit As System.Nullable(Of Integer)
-        Public Property hasAxleLink As System.Nullable(Of Boolean)
         Public Property articleNo As String
         Public Property hasPartList As System.Nullable(Of Boolean)
-        Public Property hasMarkLink As System.Nullable(Of Boolean)
         Public Property genericArticleId As System.Nullable(Of Long)
-        Public Property hasPrices As System.Nullable(Of Boolean)
-        Public Property hasSecurityInfo As System.Nullable(Of Boolean)
         Public Property brandName As String
         Public Property brandNo As System.Nullable(Of Long)
         Public Property articleName As String
-        Public Property hasMotorLink As System.Nullable(Of Boolean)
-        Public Property articleState As System.Nullable(Of Long)
-        Public Property hasDocuments As System.Nullable(Of Boolean)
-        Public Property articleStateName As String
         Public Property partArticleId As System.Nullable(Of Long)
         Public Property genericArticleName As String
         Public Property quantity As System.Nullable(Of Integer)
         Public Property articleAddName As String
-        Public Property hasVehicleLink As System.Nullable(Of Boolean)
     End Class
     Public Class ArticlePartList2RecordSeq
         Public Property empty As Boolean
@@ -277,70 +202,29 @@ Namespace Core.TecDocProxy
     End Class
     Public Class ArticlePartList2Request
         Public Property articleLinkId As System.Nullable(Of Long)
-        Public Property motorId As System.Nullable(Of Long)
         Public Property country As String
         Public Property articleId As Long
         Public Property lang As String
-        Public Property axleId As System.Nullable(Of Long)
-        Public Property markId As System.Nullable(Of Long)
         Public Property priceDate As System.Nullable(Of Integer)
         Public Property carId As System.Nullable(Of Long)
         Public Property provider As Integer
     End Class
     Public Class ArticlePartList2Response
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As ArticlePartList2RecordSeq
     End Class
     Public Class ArticlePricesNormalAustauschRecord
-        Public Property priceUnitName As String
-        Public Property price As System.Nullable(Of Integer)
-        Public Property currency As String
-        Public Property quantityUnitName As String
-        Public Property priceTypeId As System.Nullable(Of Long)
-        Public Property validDateTo As System.Nullable(Of Integer)
-        Public Property hasLessDiscount As System.Nullable(Of Boolean)
-        Public Property priceTypeName As String
-        Public Property validDateFrom As System.Nullable(Of Integer)
-        Public Property priceUnitId As System.Nullable(Of Long)
-        Public Property quantityUnitId As String
     End Class
     Public Class ArticlePricesNormalAustauschRecordSeq
         Public Property empty As Boolean
         Public Property array As ArticlePricesNormalAustauschRecord()
     End Class
-    Public Class ArticlePricesRecord
-        Public Property priceUnitName As String
-        Public Property discount As String
-        Public Property currency As String
-        Public Property priceTypeName As String
-        Public Property validDateFrom As System.Nullable(Of Integer)
-        Public Property priceUnitId As System.Nullable(Of Long)
-        Public Property price As System.Nullable(Of Integer)
-        Public Property quantityUnitName As String
-        Public Property priceTypeId As System.Nullable(Of Long)
-        Public Property validDateTo As System.Nullable(Of Integer)
-        Public Property hasLessDiscount As System.Nullable(Of Boolean)
-        Public Property quantityUnitId As String
-    End Class
-    Public Class ArticlePricesRecordSeq
-        Public Property empty As Boolean
-        Public Property array As ArticlePricesRecord()
-    End Class
     Public Class ArticlesByIds2Record
-        Public Property mainArticle As MainArticlesRecordSeq
-        Public Property directArticle As ArticleDirectSearchById2Record
-        Public Property replacedByNumber As ReplacedByNumbersRecordSeq
-        Public Property replacedNumber As ReplacedNumbersRecordSeq
         Public Property articleAttributes As AssignedArticleAttributsRecordSeq
-        Public Property articleInfo As AssignedArticleInfosRecordSeq
         Public Property articleDocuments As ArticleDocumentsRecordSeq
         Public Property oenNumbers As ArticleOENumbersRecordSeq
         Public Property assignedArticle As AssignedArticleById2Record
         Public Property normalAustauschPrice As ArticlePricesNormalAustauschRecordSeq
-        Public Property documentData As ArticleDocumentsByDocIdRecordSeq
-        Public Property articlePrices As ArticlePricesRecordSeq
-        Public Property eanNumber As EanNumbersRecordSeq
         Public Property immediateInfo As ImmediateInfosRecordSeq
         Public Property usageNumbers As UsageNumbersRecordSeq
         Public Property immediateAttributs As ImmediateAttributsRecordSeq
@@ -351,19 +235,11 @@ Namespace Core.TecDocProxy
     End Class
     Public Class ArticlesByIds2Response
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As ArticlesByIds2RecordSeq
     End Class
     Public Class AssignedArticleAttributsRecord
-        Public Property attrIsConditional As System.Nullable(Of Boolean)
         Public Property attrUnit As String
         Public Property attrId As System.Nullable(Of Long)
-        Public Property attrType As String
-        Public Property attrValueId As System.Nullable(Of Long)
-        Public Property attrSuccessorId As System.Nullable(Of Long)
-        Public Property attrBlockNo As System.Nullable(Of Long)
-        Public Property attrIsInterval As System.Nullable(Of Boolean)
-        Public Property attrShortName As String
         Public Property attrValue As String
         Public Property attrName As String
     End Class
@@ -372,37 +248,12 @@ Namespace Core.TecDocProxy
         Public Property array As AssignedArticleAttributsRecord()
     End Class
     Public Class AssignedArticleById2Record
-        Public Property hasOEN As System.Nullable(Of Boolean)
-        Public Property hasAppendage As System.Nullable(Of Boolean)
-        Public Property packingUnit As System.Nullable(Of Integer)
         Public Property articleId As System.Nullable(Of Long)
-        Public Property quantityPerPackingUnit As System.Nullable(Of Integer)
         Public Property hasCsGraphics As System.Nullable(Of Boolean)
-        Public Property hasAxleLink As System.Nullable(Of Boolean)
         Public Property articleNo As String
         Public Property hasPartList As System.Nullable(Of Boolean)
-        Public Property hasMarkLink As System.Nullable(Of Boolean)
-        Public Property hasUsage As System.Nullable(Of Boolean)
-        Public Property hasPrices As System.Nullable(Of Boolean)
         Public Property articleLinkId As System.Nullable(Of Long)
-        Public Property hasSecurityInfo As System.Nullable(Of Boolean)
-        Public Property hasMotorLink As System.Nullable(Of Boolean)
-        Public Property articleState As System.Nullable(Of Long)
-        Public Property hasDocuments As System.Nullable(Of Boolean)
-        Public Property articleStateName As String
         Public Property articleAddName As String
-        Public Property hasLessDiscount As System.Nullable(Of Boolean)
-        Public Property hasVehicleLink As System.Nullable(Of Boolean)
-    End Class
-    Public Class AssignedArticleInfosRecord
-        Public Property infoTypeName As String
-        Public Property infoText As String
-        Public Property infoType As System.Nullable(Of Long)
-        Public Property infoId As System.Nullable(Of Long)
-    End Class
-    Public Class AssignedArticleInfosRecordSeq
-        Public Property empty As Boolean
-        Public Property array As AssignedArticleInfosRecord()
     End Class
     Public Class AssignedArticlesByIdsRequest
         Public Property oeNumbers As Boolean
@@ -455,24 +306,6 @@ Namespace Core.TecDocProxy
         Public Property immediateAttributs As Boolean
         Public Property usageNumbers As Boolean
     End Class
-    Public Class AxleByIdRecord
-        Public Property manuName As String
-        Public Property yearOfConstrFrom As Integer
-        Public Property axleId As Long
-        Public Property axleDescription As String
-        Public Property axleLoadUpto As Integer
-        Public Property yearOfConstrTo As Integer
-        Public Property modelName As String
-        Public Property axleTypeId As Long
-        Public Property manuShortName As String
-        Public Property axleLoadFrom As Integer
-        Public Property modelId As Long
-        Public Property manuId As Long
-    End Class
-    Public Class AxleByIdRecordSeq
-        Public Property empty As Boolean
-        Public Property array As AxleByIdRecord()
-    End Class
     Public Class ChildNodesAllLinkingTarget2Record
         Public Property assemblyGroupName As String
         Public Property assemblyGroupNodeId As System.Nullable(Of Long)
@@ -483,17 +316,16 @@ Namespace Core.TecDocProxy
         Public Property array As ChildNodesAllLinkingTarget2Record()
         Public Property empty As Boolean
     End Class
+    Public Class ChildNodesAllLinkingTarget2Request
+        Public Property childNodes As Boolean
+        Public Property lang As String
+        Public Property linkingTargetType As String
+        Public Property parentNodeId As System.Nullable(Of Long)
+        Public Property provider As Integer
+    End Class
     Public Class ChildNodesAllLinkingTarget2Response
         Public Property data As ChildNodesAllLinkingTarget2RecordSeq
         Public Property status As Integer
-        Public Property statusText As String
-    End Class
-    Public Class EanNumbersRecord
-        Public Property eanNumber As String
-    End Class
-    Public Class EanNumbersRecordSeq
-        Public Property empty As Boolean
-        Public Property array As EanNumbersRecord()
     End Class
     Public Class GenericArticlesByManufacturer6Record
         Public Property articleNormName As String
@@ -506,7 +338,6 @@ Namespace Core.TecDocProxy
         Public Property empty As Boolean
     End Class
     Public Class GenericArticlesByManufacturer6Request
-        Public Property resultMode As System.Nullable(Of Integer)
         Public Property brandNo As LongList
         Public Property sortMode As Integer
         Public Property country As String
@@ -519,35 +350,11 @@ Namespace Core.TecDocProxy
     End Class
     Public Class GenericArticlesByManufacturer6Response
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As GenericArticlesByManufacturer6RecordSeq
     End Class
-    Public Class ImmediateAttributsLinkedElementsRecord
-        Public Property attrIsConditional As System.Nullable(Of Boolean)
-        Public Property attrUnit As String
-        Public Property attrId As System.Nullable(Of Long)
-        Public Property attrType As String
-        Public Property attrSuccessorId As System.Nullable(Of Long)
-        Public Property attrBlockNo As System.Nullable(Of Long)
-        Public Property attrIsInterval As System.Nullable(Of Boolean)
-        Public Property attrShortName As String
-        Public Property attrValue As String
-        Public Property attrName As String
-    End Class
-    Public Class ImmediateAttributsLinkedElementsRecordSeq
-        Public Property empty As Boolean
-        Public Property array As ImmediateAttributsLinkedElementsRecord()
-    End Class
     Public Class ImmediateAttributsRecord
-        Public Property attrIsConditional As System.Nullable(Of Boolean)
         Public Property attrUnit As String
         Public Property attrId As System.Nullable(Of Long)
-        Public Property attrType As String
-        Public Property attrValueId As System.Nullable(Of Long)
-        Public Property attrSuccessorId As System.Nullable(Of Long)
-        Public Property attrBlockNo As System.Nullable(Of Long)
-        Public Property attrIsInterval As System.Nullable(Of Boolean)
-        Public Property attrShortName As String
         Public Property attrValue As String
         Public Property attrName As String
     End Class
@@ -556,10 +363,6 @@ Namespace Core.TecDocProxy
         Public Property array As ImmediateAttributsRecord()
     End Class
     Public Class ImmediateInfosRecord
-        Public Property infoTypeName As String
-        Public Property infoText As String
-        Public Property infoTypeId As System.Nullable(Of Long)
-        Public Property infoId As System.Nullable(Of Long)
     End Class
     Public Class ImmediateInfosRecordSeq
         Public Property empty As Boolean
@@ -586,48 +389,12 @@ Namespace Core.TecDocProxy
         Public Property empty As Boolean
         Public Property array As Long()
     End Class
-    Public Class MainArticlesRecord
-        Public Property articleName As String
-        Public Property articleId As System.Nullable(Of Long)
-        Public Property articleAddName As String
-        Public Property articleNumber As String
-    End Class
-    Public Class MainArticlesRecordSeq
-        Public Property empty As Boolean
-        Public Property array As MainArticlesRecord()
-    End Class
-    Public Class MarkByIdRecord
-        Public Property markId As System.Nullable(Of Long)
-        Public Property manuName As String
-        Public Property linkedCars As System.Nullable(Of Integer)
-        Public Property markName As String
-    End Class
-    Public Class MarkByIdRecordSeq
-        Public Property empty As Boolean
-        Public Property array As MarkByIdRecord()
-    End Class
     Public Class MotorCodesByCarIdRecord
         Public Property motorCode As String
     End Class
     Public Class MotorCodesByCarIdRecordSeq
         Public Property empty As Boolean
         Public Property array As MotorCodesByCarIdRecord()
-    End Class
-    Public Class ReplacedByNumbersRecord
-        Public Property replaceNumber As String
-        Public Property replaceArticleId As System.Nullable(Of Long)
-    End Class
-    Public Class ReplacedByNumbersRecordSeq
-        Public Property empty As Boolean
-        Public Property array As ReplacedByNumbersRecord()
-    End Class
-    Public Class ReplacedNumbersRecord
-        Public Property replaceNumber As String
-        Public Property replaceArticleId As System.Nullable(Of Long)
-    End Class
-    Public Class ReplacedNumbersRecordSeq
-        Public Property empty As Boolean
-        Public Property array As ReplacedNumbersRecord()
     End Class
     Public Class UsageNumbersRecord
         Public Property usageNumber As String
@@ -655,7 +422,6 @@ Namespace Core.TecDocProxy
     End Class
     Public Class VehicleManufacturers2Response
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As VehicleManufacturers2RecordSeq
     End Class
     Public Class VehicleModels2Record
@@ -680,7 +446,6 @@ Namespace Core.TecDocProxy
     End Class
     Public Class VehicleModels2Response
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As VehicleModels2RecordSeq
     End Class
     Public Class VehicleSimplifiedSelection4Record
@@ -693,11 +458,9 @@ Namespace Core.TecDocProxy
     End Class
     Public Class VehicleSimplifiedSelection4Response
         Public Property status As Integer
-        Public Property statusText As String
         Public Property data As VehicleSimplifiedSelection4RecordSeq
     End Class
     Public Class VehicleSimplifiedSelectionRecord
-        Public Property firstCountry As String
         Public Property yearOfConstrFrom As System.Nullable(Of Integer)
         Public Property linked As System.Nullable(Of Integer)
         Public Property carName As String
@@ -719,6 +482,6 @@ Namespace Core.TecDocProxy
         Public Property manuId As Long
         Public Property provider As Integer
         Public Property carType As String
-        Public Property countryUserSetting As String
     End Class
+
 End Namespace

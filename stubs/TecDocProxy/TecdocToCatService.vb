@@ -203,12 +203,21 @@ Namespace Core.TecDocProxy
             Return New GenericArticlesByManufacturer6Response With {.status = 200, .data = New GenericArticlesByManufacturer6RecordSeq With {.array = L.ToArray, .empty = L.Count = 0}}
         End Function
 
+        ''' <summary>The child assembly groups of a node (the root with none).</summary>
+        Public Function getChildNodesAllLinkingTarget2(ByVal in0 As ChildNodesAllLinkingTarget2Request) As ChildNodesAllLinkingTarget2Response
+            Return ChildNodes(in0.parentNodeId, Nothing)
+        End Function
+
         ''' <summary>The child assembly groups of a node (the root with none) that hold articles linked to the vehicle.</summary>
         Public Function getLinkedChildNodesAllLinkingTarget(ByVal in0 As LinkedChildNodesAllLinkingTargetRequest) As ChildNodesAllLinkingTarget2Response
+            Return ChildNodes(in0.parentNodeId, in0.linkingTargetId)
+        End Function
+
+        Private Function ChildNodes(ByVal ParentNodeId As Long?, ByVal LinkingTargetId As Long?) As ChildNodesAllLinkingTarget2Response
             Dim L As New List(Of ChildNodesAllLinkingTarget2Record)
             For Each R As DataRow In Rows("SELECT g.NodeId, g.ParentNodeId, g.Name, (SELECT COUNT(*) FROM TECDOC_AssemblyGroups c WHERE c.ParentNodeId = g.NodeId) AS Childs FROM TECDOC_AssemblyGroups g " &
                                           "WHERE ((@p0 IS NULL AND g.ParentNodeId IS NULL) OR g.ParentNodeId = @p0) AND (@p1 IS NULL OR EXISTS (SELECT 1 FROM TECDOC_ArticleLinks l JOIN TECDOC_AssemblyGroups n ON n.NodeId = l.NodeId WHERE l.CarId = @p1 AND (n.NodeId = g.NodeId OR n.ParentNodeId = g.NodeId))) ORDER BY g.Name",
-                                          in0.parentNodeId, in0.linkingTargetId).Rows
+                                          ParentNodeId, LinkingTargetId).Rows
                 L.Add(New ChildNodesAllLinkingTarget2Record With {.assemblyGroupNodeId = N(R("NodeId")), .parentNodeId = N(R("ParentNodeId")), .assemblyGroupName = S(R("Name")), .hasChilds = CInt(R("Childs")) > 0})
             Next
             Return New ChildNodesAllLinkingTarget2Response With {.status = 200, .data = New ChildNodesAllLinkingTarget2RecordSeq With {.array = L.ToArray, .empty = L.Count = 0}}
