@@ -3,6 +3,7 @@ Imports Core.Login.Enums
 Imports Infragistics.Win.UltraWinEditors
 Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win.UltraWinListView
+Imports Infragistics.Win.UltraWinTree
 
 ''' <summary>
 ''' Menu key TACDOC_SEARCH (Ixleza.Tecdoc.TecDoc.ShowDefaultTecDocInterface) through 055's own
@@ -53,6 +54,25 @@ Public Class TecdocTests
             Assert.Equal("NF 101", Row.Cells("Number").Value)
             Assert.Equal("NORDFILTR", Row.Cells("Brand").Value)
             Assert.Equal("Olejový filtr", Row.Cells("Name").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchCar_ListsTheVehiclesPartsByAssemblyGroup()
+        ' As 016's contact centre does: Core's catalogue interface opens a vehicle.
+        Core.NETCore.Catalogs.Tecdoc.TecDocInterface.GetInterface.SearchCar(9101, 9201, 9301)
+        Using F = Open()
+            Dim Tree = Find(Of UltraTree)(F, "ut_Sortimenty")
+            ' The vehicle's groups that have subgroups: Filtry; Brzdy has none.
+            Dim Filtry = Tree.Nodes.Cast(Of UltraTreeNode).Single()
+            Assert.Equal("Filtry", Filtry.Text)
+            Filtry.Expand()
+            Application.DoEvents()
+            Dim Olejovy = Filtry.Nodes.Cast(Of UltraTreeNode).Single()
+            Assert.Equal("Olejový filtr", Olejovy.Text)
+            Tree.SelectedNode = Olejovy
+            Application.DoEvents()
+            Assert.Equal({"AD 7744", "NF 101"}, Numbers(Find(Of UltraGrid)(F, "IxleZaGrid1")))
         End Using
     End Sub
 

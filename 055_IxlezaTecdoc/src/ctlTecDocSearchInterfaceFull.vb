@@ -62,7 +62,7 @@ Partial Public Class ctlTecDocSearchInterfaceFull
 #Region " Promenne "
     'Priznak, ze se udalosti obsluhuji jen jednou
     Private iTargetType As String
-    Private iTypHledani As TecDocSearchEngine.TecDocSearchType
+    Private iTypHledani As TecDocSearchEngine.TecDocSearchType = TecDocSearchEngine.TecDocSearchType.ByCar
     Private FilledDetailCol As Collection
     Private TecDocResult As InterfaceDefinition.RALMETEC.TecDocResult
     Private WebCatalogResult As InterfaceDefinition.RALMETEC.WebCatalogResult

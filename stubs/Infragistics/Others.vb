@@ -698,28 +698,34 @@ Namespace Infragistics.Win.UltraWinListView
     End Class
     Public Class SelectedItemsCollection
         Implements IEnumerable
-        Private ReadOnly _base As ListView.SelectedListViewItemCollection
-        Friend Sub New(b As ListView.SelectedListViewItemCollection)
-            _base = b
+        Private ReadOnly _owner As ListView
+        Friend Sub New(owner As ListView)
+            _owner = owner
         End Sub
+        ''' <summary>The items marked selected, also while the list has no window yet (a hidden panel).</summary>
+        Private Function Selected() As List(Of UltraListViewItem)
+            Return _owner.Items.Cast(Of ListViewItem).Where(Function(i) i.Selected).Cast(Of UltraListViewItem).ToList
+        End Function
         Default Public ReadOnly Property Item(index As Integer) As UltraListViewItem
             Get
-                Return CType(_base(index), UltraListViewItem)
+                Return Selected()(index)
             End Get
         End Property
         Public ReadOnly Property Count As Integer
             Get
-                Return _base.Count
+                Return Selected().Count
             End Get
         End Property
         Public Sub Clear()
-            _base.Clear()
+            For Each i In Selected()
+                i.Selected = False
+            Next
         End Sub
         Public Sub Add(item As UltraListViewItem)
             item.Selected = True
         End Sub
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _base.Cast(Of UltraListViewItem).ToList.GetEnumerator
+            Return Selected().GetEnumerator
         End Function
     End Class
 
@@ -793,7 +799,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Event ItemCheckStateChanging As EventHandler(Of ItemCheckStateChangingEventArgs)
         Public Sub New()
             Items = New ItemsCollection(MyBase.Items)
-            SelectedItems = New SelectedItemsCollection(MyBase.SelectedItems)
+            SelectedItems = New SelectedItemsCollection(Me)
             MainColumn = New UltraListViewMainColumn With {.Key = "MainColumn", .Text = ""}
             AddHandler SubItemColumns.CollectionChanged, Sub() ShowColumns()
             HideSelection = False
