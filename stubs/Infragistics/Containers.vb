@@ -1,7 +1,8 @@
-' Stand-in for the Infragistics container controls that 055 (TecDoc) places on its forms: the
-' explorer bar group container, the popup control container, the control container editor and
-' the ribbon customization provider. Built on Windows Forms; the popup shows its control in a
-' ToolStripDropDown.
+' Stand-in for the Infragistics pieces that 055 (TecDoc) places on its forms: the explorer bar
+' group container, the popup control container and the toolbar's popup control container tool
+' (their control shown in a ToolStripDropDown), the control container editor and the ribbon
+' customization provider (settings only), a grid band's column groups and its row enumerator,
+' and the enums of the tree, scroll bar, split button and toolbar settings.
 Imports System.ComponentModel
 Imports System.Windows.Forms
 Imports System.Drawing
