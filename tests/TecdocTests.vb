@@ -85,6 +85,19 @@ Public Class TecdocTests
     End Sub
 
     <Fact>
+    Public Sub SearchByCode_RejectsNoKindAndKeepsOnlyTheExactName()
+        Dim NoKind = Ixleza.Tecdoc.TecDocSearchEngine.TecDocSearchByCode("NF101", -1, False, "", New List(Of Integer))
+        Assert.Equal(Ixleza.Tecdoc.TecDocSearchEngine.ResponseStatus.Err, NoKind.Status)
+        Assert.Empty(NoKind.ResultSet.Items)
+        ' The name filter ignores case; a name that no hit has leaves an empty result that is still OK.
+        Dim Named = Ixleza.Tecdoc.TecDocSearchEngine.TecDocSearchByCode("03L115562", 1, False, "OLEJOVÝ FILTR", New List(Of Integer))
+        Assert.Equal(2, Named.ResultSet.Items.Count)
+        Dim Other = Ixleza.Tecdoc.TecDocSearchEngine.TecDocSearchByCode("03L115562", 1, False, "Vzduchový filtr", New List(Of Integer))
+        Assert.Equal(Ixleza.Tecdoc.TecDocSearchEngine.ResponseStatus.OK, Other.Status)
+        Assert.Empty(Other.ResultSet.Items)
+    End Sub
+
+    <Fact>
     Public Sub BrandFilter_LeavesOnlyTheCheckedBrands()
         Using F = Open()
             Dim Grd = SearchNumber(F, "optOENumber", "03L115562")
