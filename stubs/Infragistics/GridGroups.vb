@@ -15,6 +15,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property Key As String
         Public ReadOnly Property Header As New BandHeader
         Public Property CellAppearance As New Appearance
+        Public Property Width As Integer
         Public Property Hidden As Boolean
             Get
                 Return _Hidden

@@ -233,6 +233,9 @@ Namespace Infragistics.Win.UltraWinTree
         Public Sub BringIntoView()
             EnsureVisible()
         End Sub
+        Public Sub BringIntoView(ByVal allowScrollingToTop As Boolean)
+            EnsureVisible()
+        End Sub
         ''' <summary>Edits the node's text in place; the tree allows it for this edit.</summary>
         Public Shadows Sub BeginEdit()
             If TreeView IsNot Nothing Then TreeView.LabelEdit = True
@@ -418,6 +421,11 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows Event AfterSelect As EventHandler(Of SelectEventArgs)
         Public Shadows Event BeforeExpand As EventHandler(Of CancelableNodeEventArgs)
         Public Shadows Event AfterLabelEdit As EventHandler(Of NodeEventArgs)
+        Public Shadows Event AfterExpand As EventHandler(Of NodeEventArgs)
+        Protected Overrides Sub OnAfterExpand(e As TreeViewEventArgs)
+            MyBase.OnAfterExpand(e)
+            RaiseEvent AfterExpand(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
+        End Sub
         ''' <summary>The selected node, or none.</summary>
         Public ReadOnly Property SelectedNodes As List(Of UltraTreeNode)
             Get
@@ -540,6 +548,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property SubItemAppearance As New Appearance
     End Class
     Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
+        Public Property ItemAppearance As New Appearance
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
         Public Sub New()
@@ -599,6 +608,9 @@ Namespace Infragistics.Win.UltraWinListView
         Inherits ListViewItem
         Public Sub New()
             SubItems = New SubItemsCollection(Me)
+        End Sub
+        Public Sub BringIntoView()
+            EnsureVisible()
         End Sub
         Public Shadows ReadOnly Property SubItems As SubItemsCollection
         Private _Enabled As Boolean = True
@@ -699,34 +711,46 @@ Namespace Infragistics.Win.UltraWinListView
     End Class
     Public Class SelectedItemsCollection
         Implements IEnumerable
-        Private ReadOnly _base As ListView.SelectedListViewItemCollection
-        Friend Sub New(b As ListView.SelectedListViewItemCollection)
-            _base = b
+        Private ReadOnly _owner As ListView
+        Friend Sub New(owner As ListView)
+            _owner = owner
         End Sub
+        ''' <summary>The items marked selected, also while the list has no window yet (a hidden panel).</summary>
+        Private Function Selected() As List(Of UltraListViewItem)
+            Return _owner.Items.Cast(Of ListViewItem).Where(Function(i) i.Selected).Cast(Of UltraListViewItem).ToList
+        End Function
         Default Public ReadOnly Property Item(index As Integer) As UltraListViewItem
             Get
-                Return CType(_base(index), UltraListViewItem)
+                Return Selected()(index)
             End Get
         End Property
         Public ReadOnly Property Count As Integer
             Get
-                Return _base.Count
+                Return Selected().Count
             End Get
         End Property
         Public Sub Clear()
-            _base.Clear()
+            For Each i In Selected()
+                i.Selected = False
+            Next
         End Sub
         Public Sub Add(item As UltraListViewItem)
             item.Selected = True
         End Sub
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _base.Cast(Of UltraListViewItem).ToList.GetEnumerator
+            Return Selected().GetEnumerator
         End Function
     End Class
 
     Public Class ItemSelectionChangingEventArgs : Inherits CancelEventArgs
     End Class
     Public Class ItemSelectionChangedEventArgs : Inherits EventArgs
+        Public Sub New()
+        End Sub
+        Public Sub New(selectedItems As SelectedItemsCollection)
+            Me.SelectedItems = selectedItems
+        End Sub
+        Public ReadOnly Property SelectedItems As SelectedItemsCollection
     End Class
     Public Class ItemCheckStateChangingEventArgs : Inherits CancelEventArgs
         Public Sub New(item As UltraListViewItem, newValue As CheckState)
@@ -790,7 +814,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Event ItemActivating As EventHandler(Of ItemActivatingEventArgs)
         Public Sub New()
             Items = New ItemsCollection(MyBase.Items)
-            SelectedItems = New SelectedItemsCollection(MyBase.SelectedItems)
+            SelectedItems = New SelectedItemsCollection(Me)
             MainColumn = New UltraListViewMainColumn With {.Key = "MainColumn", .Text = ""}
             AddHandler SubItemColumns.CollectionChanged, Sub() ShowColumns()
             HideSelection = False
@@ -878,7 +902,7 @@ Namespace Infragistics.Win.UltraWinListView
         Protected Overrides Sub OnItemSelectionChanged(e As ListViewItemSelectionChangedEventArgs)
             RaiseEvent ItemSelectionChanging(Me, New ItemSelectionChangingEventArgs)
             MyBase.OnItemSelectionChanged(e)
-            RaiseEvent ItemSelectionChanged(Me, New ItemSelectionChangedEventArgs)
+            RaiseEvent ItemSelectionChanged(Me, New ItemSelectionChangedEventArgs(SelectedItems))
         End Sub
         Protected Overrides Sub OnItemCheck(e As ItemCheckEventArgs)
             Dim a As New ItemCheckStateChangingEventArgs(CType(MyBase.Items(e.Index), UltraListViewItem), e.NewValue)
