@@ -284,4 +284,36 @@ Public Class CrossTests
             Assert.Equal(DBNull.Value, RowOf(Grd, "ID_Skupina", Alone).Cells("Oem_Cislo").Value)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The cross search's kinds (cboMetoda, 057 ctlCross.Hledat: 1 starts, 2 ends, 3 contains,
+    ''' 4 exact): 'Obsahuje' finds a number by digits from its middle, 'Přesně se shoduje' only by
+    ''' all of them. A search that finds nothing leaves the grid empty.
+    ''' </summary>
+    <Fact>
+    Public Sub CrossFind_ContainsAndExactSearchAsTheirNames()
+        Dim Maker = Insert("INSERT INTO CROSS_Vyrobci (Nazev, ID_Typ) VALUES (N'Opel test', 1)")
+        Dim Oem = Insert("INSERT INTO CROSS_Oem (OEM_Cislo, OEM_Cislo_EX1, ID_Vyrobce) VALUES (N'9 356 724', N'9356724', @p0)", Maker)
+        Dim Group = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, ID_Level, ID_Parent) VALUES (N'KL900', N'Mahle', 1, -1)")
+        Insert("INSERT INTO CROSS_Connection (ID_Oem, ID_Produkt) VALUES (@p0, @p1)", Oem, Group)
+        Using F As New IxleZa.Cross.FrmCross
+            F.Show()
+            Dim Ctl = Find(Of IxleZa.Cross.ctlCross)(F, "CtlCross1")
+            Dim Metoda = Find(Of UltraComboEditor)(Ctl, "cboMetoda")
+            Dim Txt = Find(Of Ixleza.Controls.ITextEditor)(Ctl, "txtHledani")
+            Dim Grd = Find(Of UltraGrid)(Ctl, "grd")
+            Dim Search = Function(Mode As Core.Enums.MetodaHledani, Text As String) As Boolean
+                             Metoda.Value = Mode
+                             Txt.Text = Text
+                             ' Each search binds a table of its own.
+                             Dim Shown = Grd.DataSource
+                             Txt.OnEditorButtonClick(Txt.ButtonsRight("Find"))
+                             WaitFor(Function() Grd.DataSource IsNot Shown)
+                             Return RowOf(Grd, "ID_Oem", Oem) IsNot Nothing
+                         End Function
+            Assert.True(Search(Core.Enums.MetodaHledani.Obsahuje, "5672"))
+            Assert.False(Search(Core.Enums.MetodaHledani.PresnaShoda, "5672"))
+            Assert.True(Search(Core.Enums.MetodaHledani.PresnaShoda, "9356724"))
+        End Using
+    End Sub
 End Class

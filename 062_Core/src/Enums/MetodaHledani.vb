@@ -1,14 +1,15 @@
 Namespace Enums
     ''' <summary>
     ''' Způsob hledání textu v záhlaví seznamu (IxlezaCaption.DefaultSearchMode). Pět základních
-    ''' hodnot; ostatní jména, jak je části píší, jsou jejich synonyma.
+    ''' hodnot; ostatní jména, jak je části píší, jsou jejich synonyma. Čísla 1 až 4 jsou ta, která
+    ''' části samy používají (057 ctlCross.Hledat: 1 začíná, 2 končí, 3 obsahuje, 4 přesně).
     ''' </summary>
     Public Enum MetodaHledani
-        Obsahuje = 0
         Zacina = 1
         Konci = 2
-        Presne = 3
-        VsechnaSlova = 4
+        Obsahuje = 3
+        Presne = 4
+        VsechnaSlova = 5
         AllInWords = VsechnaSlova
         AllWords = VsechnaSlova
         AND_ = VsechnaSlova
