@@ -51,6 +51,25 @@ Partial Public Class GetScan
 
     End Sub
 
+    ''' <summary>
+    ''' Naplni volby skenovani: skenery WIA (polozka 0 = zadny vybrany), rozliseni a barvy.
+    ''' </summary>
+    Private Sub Init()
+        CboScanner.Items.Add("", "(vyberte skener)")
+        For Each di As WIA.DeviceInfo In New WIA.DeviceManager().DeviceInfos
+            CboScanner.Items.Add(di.DeviceID, di.Name)
+        Next
+        CboScanner.SelectedIndex = 0
+        For Each dpi As Integer In New Integer() {150, 200, 300}
+            CboRozliseni.Items.Add(dpi, dpi & " dpi")
+        Next
+        CboRozliseni.SelectedIndex = 0
+        CboBarvy.Items.Add(WiaScan.colormode.ScanRGB, "Barevně")
+        CboBarvy.Items.Add(WiaScan.colormode.ScanGray, "Odstíny šedi")
+        CboBarvy.Items.Add(WiaScan.colormode.ScanBW, "Černobíle")
+        CboBarvy.SelectedIndex = 0
+    End Sub
+
     Private document As New Document
     Private writer As PdfWriter = Nothing
     Private twain As Priore.Controls.Twain

@@ -44,6 +44,28 @@ Module WiaScan
         End Function
 
 
+        ''' <summary>
+        ''' Naskenuje jednu stranku skenerem DeviceID (WIA) v rozliseni DPI a barevnem rezimu Barvy
+        ''' (colormode); errstring je True, kdyz se sken povedl.
+        ''' </summary>
+        Public Shared Function ScanImageviaWIA(ByVal DeviceID As String, ByVal DPI As Integer, ByVal Barvy As colormode) As ScanImageRT
+            Dim ret As ScanImageRT
+            Try
+                For Each di As WIA.DeviceInfo In New WIA.DeviceManager().DeviceInfos
+                    If di.DeviceID = DeviceID Then
+                        Dim it As WIA.Item = di.Connect().Items(1)
+                        it.Resolution = DPI
+                        it.ColorMode = Barvy
+                        ret.img = New Bitmap(New MemoryStream(CType(it.Transfer(WIA.FormatID.wiaFormatBMP).FileData.BinaryData, Byte())))
+                        ret.errstring = True
+                    End If
+                Next
+            Catch ex As Exception
+                ret.errstring = False
+            End Try
+            Return ret
+        End Function
+
         Public Shared Function ScanImageviaTWAIN(ByVal tw As Priore.Controls.Twain) As System.Drawing.Image
             Try
 
@@ -158,7 +180,9 @@ Module WiaScan
             Try
 
 
-                Dim jpg = iTextSharp.text.Image.GetInstance(obrazforsave, System.Drawing.Imaging.ImageFormat.Jpeg)
+                Dim ms As New MemoryStream
+                obrazforsave.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
+                Dim jpg = iTextSharp.text.Image.GetInstance(ms.ToArray())
                 jpg.Alignment = 1
 
                 ' Fits within the page less 10 points in each dimension, keeping aspect ratio; an

@@ -418,6 +418,12 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows Event AfterSelect As EventHandler(Of SelectEventArgs)
         Public Shadows Event BeforeExpand As EventHandler(Of CancelableNodeEventArgs)
         Public Shadows Event AfterLabelEdit As EventHandler(Of NodeEventArgs)
+        ''' <summary>Raised when the user starts dragging the selected node.</summary>
+        Public Event SelectionDragStart As EventHandler
+        Protected Overrides Sub OnItemDrag(e As ItemDragEventArgs)
+            MyBase.OnItemDrag(e)
+            RaiseEvent SelectionDragStart(Me, EventArgs.Empty)
+        End Sub
         ''' <summary>The selected node, or none.</summary>
         Public ReadOnly Property SelectedNodes As List(Of UltraTreeNode)
             Get

@@ -23,5 +23,11 @@ Public Module mdDateTime
         End Try
     End Function
 
+    ''' <summary>Datum a cas z textu; text, ktery neni datem, vraci prazdne datum (Nothing).</summary>
+    Public Function DateTimeFromString(ByVal Text As String) As Date
+        If IsDate(Text) Then Return CDate(Text)
+        Return Nothing
+    End Function
+
 End Module
 End Namespace

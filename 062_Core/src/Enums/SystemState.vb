@@ -10,5 +10,7 @@ Public Enum SystemState
     Runtime = AP_WORKING
     ''' <summary>Jadro je pripravene (po prihlaseni), jako AP_WORKING.</summary>
     Initialized = AP_WORKING
+    ''' <summary>Program bezi (po prihlaseni), jako AP_WORKING.</summary>
+    BEZI = AP_WORKING
 End Enum
 End Namespace

@@ -8,12 +8,14 @@ Public Class FileTypeInfo
         Public ReadOnly Property Popis As String
         Public ReadOnly Property Ikona_16_16 As Icon
         Public ReadOnly Property Ikona_32_32 As Icon
+        Public ReadOnly Property Ikona_48_48 As Icon
 
         Public Sub New(ByVal Pripona As String)
             Me.Pripona = LCase(Trim(Pripona & "")).TrimStart("."c)
             Popis = "Soubor " & UCase(Me.Pripona)
             Ikona_32_32 = New Icon(SystemIcons.WinLogo, 32, 32)
             Ikona_16_16 = New Icon(SystemIcons.WinLogo, 16, 16)
+            Ikona_48_48 = New Icon(SystemIcons.WinLogo, 48, 48)
         End Sub
     End Class
 
