@@ -16,8 +16,11 @@ Public Class FileMgmTests
     Private ReadOnly Paths As New List(Of String)
 
     Public Sub New(Fixture As StartFixture)
-        ' The start sets this once the user is logged in; the file manager loads only then.
+        ' The start opens the ADODB connections and sets the state once the user is logged in.
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, Core.Login.Enums.LoginTypes.NamePassword, Core.Login.Enums.InterfaceTypes.Standard, New Collection)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
         Core.CoreProperties.CoreInfo.State = Core.Enums.SystemState.AP_WORKING
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -139,8 +142,9 @@ Public Class FileMgmTests
             ' Found again from another folder through the search box.
             SelectFolder(F, -2)
             Assert.DoesNotContain(Name, Names(F))
-            Find(Of Ixleza.Controls.ITextEditor)(F, "TxtHledanytext").Text = Name
-            Find(Of Button)(F, "BtnHledat").PerformClick()
+            Dim Hledani = Find(Of Control)(F, "pnHledani")
+            Find(Of Ixleza.Controls.ITextEditor)(Hledani, "TxtHledanytext").Text = Name
+            Find(Of Button)(Hledani, "BtnHledat").PerformClick()
             Application.DoEvents()
             Assert.Equal({Name}, Names(F))
 
