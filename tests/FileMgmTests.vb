@@ -209,4 +209,18 @@ Public Class FileMgmTests
             Assert.Null(Value("SELECT ID FROM FILES WHERE ID=@ID", ID))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub FolderMadeUnderTheUsersRootIsTheUsersAndListedThereAgain()
+        Using F = Open()
+            SelectFolder(F, -2)
+            Tool(F, "FoldersView1", "Nová složka")
+            Dim ID = CInt(Tree(F).SelectedNodes(0).Key)
+            Folders.Add(ID)
+            Assert.Equal(1, CInt(Value("SELECT ID_Uzivatel FROM FILES_Slozky WHERE ID=@ID AND ID_Parent=-2", ID)))
+            ' Reloaded: the user's root lists the folders the user owns.
+            Tool(F, "FoldersView1", "Aktualizovat")
+            Assert.Equal("-2", CType(Tree(F).GetNodeByKey(CStr(ID)).Parent, UltraTreeNode).Key)
+        End Using
+    End Sub
 End Class

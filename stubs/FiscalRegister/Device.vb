@@ -56,6 +56,8 @@ Public Class Device
         Catch ex As SocketException
             ' Stopped.
         Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException
+            ' Stopped before the first accept.
         End Try
     End Sub
 
