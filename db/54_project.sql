@@ -205,7 +205,7 @@ CREATE TABLE SYSTEM_Kontakty_Osoby (
 GO
 
 -- A file's extension, size and date (the task preview lists a task's files).
-ALTER TABLE FILES ADD F_Pripona nvarchar(20) NULL, F_Velikost int NULL, Datum_Insert datetime NULL;
+ALTER TABLE FILES ADD F_Pripona nvarchar(50) NULL, F_Velikost bigint NULL, Datum_Insert datetime NULL;
 GO
 
 ALTER TABLE UZIVATELE ADD IDLanguage int NULL;

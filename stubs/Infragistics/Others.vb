@@ -426,6 +426,12 @@ Namespace Infragistics.Win.UltraWinTree
             MyBase.OnAfterExpand(e)
             RaiseEvent AfterExpand(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
         End Sub
+        ''' <summary>Raised when the user starts dragging the selected node.</summary>
+        Public Event SelectionDragStart As EventHandler
+        Protected Overrides Sub OnItemDrag(e As ItemDragEventArgs)
+            MyBase.OnItemDrag(e)
+            RaiseEvent SelectionDragStart(Me, EventArgs.Empty)
+        End Sub
         ''' <summary>The selected node, or none.</summary>
         Public ReadOnly Property SelectedNodes As List(Of UltraTreeNode)
             Get
