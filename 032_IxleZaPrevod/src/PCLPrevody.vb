@@ -19,10 +19,10 @@ Public Class PCLPrevody
 
 #Region " Přidání nové přežíčky "
     Public Overloads Function Add() As Integer Implements Warehouse.IxlezaInterface_Transfer.Add
-        Return PCLPrevody.Add(-1, -1)
+        Return Add(-1, -1)
     End Function
     Public Overloads Function Add(ByVal IDSkladZdroj As Integer) As Integer Implements Warehouse.IxlezaInterface_Transfer.Add
-        Return PCLPrevody.Add(IDSkladZdroj, -1)
+        Return Add(IDSkladZdroj, -1)
     End Function
     Public Overloads Function Add(ByVal IDSkladZdroj As Integer, ByVal IDSkladCil As Integer) As Integer Implements Warehouse.IxlezaInterface_Transfer.Add
         ' The new ID is returned even when the form is shown without waiting, before the user

@@ -2,7 +2,7 @@ Imports Infragistics.Win.UltraWinGrid
 Imports Ixleza.Controls
 Imports Core.Enums
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class ctlPolozkyVyroba
+Partial Class Synaptic_Prevod_Polozky
     Inherits System.Windows.Forms.UserControl
 
     'UserControl overrides dispose to clean up the component list.
@@ -26,7 +26,7 @@ Partial Class ctlPolozkyVyroba
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ctlPolozkyVyroba))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Synaptic_Prevod_Polozky))
         Dim Appearance14 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance("DIC", 251798843)
         Dim Appearance15 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance("DR", 251798844)
         Dim Band0 As Infragistics.Win.UltraWinGrid.UltraGridBand = New Infragistics.Win.UltraWinGrid.UltraGridBand("Band 0", -1)

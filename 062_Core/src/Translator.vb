@@ -30,6 +30,15 @@ Public Class Translator
                "WHEN 4 THEN N'Přislíbena podpora' WHEN 5 THEN N'Čeká na podporu' WHEN 6 THEN N'Schváleno' WHEN 7 THEN N'Změněno' ELSE N'' END as " & [Alias]
     End Function
 
+    ''' <summary>
+    ''' Vyraz T-SQL s nazvem stavu vyrobniho prikazu (NETCore.Vyroba.Enums.ProduceStates) podle
+    ''' hodnoty sloupce Column, pojmenovany Alias.
+    ''' </summary>
+    Public Shared Function TSQLProduceStates(ByVal Column As String, ByVal [Alias] As String) As String
+        Return "CASE isnull(" & Column & "," & CInt(NETCore.Vyroba.Enums.ProduceStates.Zahajeno) & ") WHEN " & CInt(NETCore.Vyroba.Enums.ProduceStates.Zahajeno) & " THEN N'Zahájeno' " &
+               "WHEN " & CInt(NETCore.Vyroba.Enums.ProduceStates.Vyrobeno) & " THEN N'Vyrobeno' ELSE N'' END as " & [Alias]
+    End Function
+
     ''' <summary>Vyraz T-SQL s prekladem textoveho sloupce do jazyka aplikace; texty se drzi v jednom jazyce, takze je to sloupec sam.</summary>
     Public Shared Function TSQLDynamic(ByVal Column As String) As String
         Return Column

@@ -8,7 +8,7 @@ Public Class User
     ''' <summary>
     ''' Jmeno osoby (prijmeni a jmeno, v_UZIVATELE_Seznam.Uzivatel); NotFound, kdyz osoba neni.
     ''' </summary>
-    Public Shared Function JmenoUzivatele(ByVal IDUser As Integer, ByVal NotFound As String) As String
+    Public Shared Function JmenoUzivatele(ByVal IDUser As Integer, Optional ByVal NotFound As String = "") As String
         Dim cm As New SqlCommand("SELECT Uzivatel FROM v_UZIVATELE_Seznam WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", IDUser)
@@ -92,6 +92,62 @@ Public Class User
             Database.Close(cm)
         End Try
     End Sub
+#End Region
+
+#Region "Role"
+    ''' <summary>Sekce, pro ktere role urcuje, ktere zaznamy uzivatel vidi.</summary>
+    Public Enum RoleSectionFilter
+        Prevody_mezi_sklady = 1
+    End Enum
+
+    ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
+    Public Enum RoleSectionOption
+        Plny_pristup = 0
+        Omezene_jen_sklady = 1
+        Omezene_jen_vlastni = 2
+        Omezeni_vlastni_nebo_sklad = 3
+        Zakazano = 4
+    End Enum
+
+    ''' <summary>Role uzivatele (UZIVATELE.ID_Role); -1, kdyz nema zadnou.</summary>
+    Public Shared Function IDRole(ByVal IDUser As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT isnull(ID_Role,-1) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDUser)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Volba role uzivatele v sekci (UZIVATELE_Role_Sekce); bez zaznamu plny pristup.</summary>
+    Public Shared Function RoleOption(ByVal IDUser As Integer, ByVal Sekce As RoleSectionFilter) As RoleSectionOption
+        Dim cm As New SqlCommand("SELECT ID_Volba FROM UZIVATELE_Role_Sekce WHERE ID_Role=@Role AND ID_Sekce=@Sekce", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Role", IDRole(IDUser))
+            cm.Parameters.AddWithValue("@Sekce", CInt(Sekce))
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return RoleSectionOption.Plny_pristup
+            Return CType(CInt(v), RoleSectionOption)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>True, kdyz prihlaseny uzivatel vidi vsechna strediska (UZIVATELE.set_VsechnaStrediska=1).</summary>
+    Public Shared ReadOnly Property ZobrazitVsechnaStrediska As Boolean
+        Get
+            Dim cm As New SqlCommand("SELECT count(*) FROM UZIVATELE WHERE ID=@ID AND isnull(set_VsechnaStrediska,0)=1", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", CurrentConnection.mdCurrent.User.ID)
+                Return CInt(cm.ExecuteScalar) > 0
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+    End Property
 #End Region
 
 End Class

@@ -1,0 +1,16 @@
+Namespace NETCore.Vyroba
+''' <summary>Druhy vyroby (DOKLADY_Vyroba.ID_Typ) a stavy vyrobniho prikazu (DOKLADY_Vyroba.Valid).</summary>
+Public Class Enums
+    Public Enum ProductionType
+        _NA = 0
+        SimpleAssembly = 1
+        SimpleDisassembly = 2
+        FullProduce = 3
+    End Enum
+
+    Public Enum ProduceStates
+        Zahajeno = 0
+        Vyrobeno = 1
+    End Enum
+End Class
+End Namespace
