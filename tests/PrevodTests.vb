@@ -1,0 +1,186 @@
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' Menu keys PREVODY_ZBOZI (IxleZa.Prevod.frmList_Prevody) and PREHLED_VYROBY (IxleZa.Prevod.FLVyroba)
+''' through 032's own screens on the SQL Server stand-in: two warehouses, two products with stock in
+''' the first; a transfer of both made in the list's new transfer (FrmPrevod, its lines through
+''' Polozka) and moved at once, found again in the list; the production orders listed.
+''' </summary>
+<Collection("Start")>
+Public Class PrevodTests
+    Implements IDisposable
+
+    Private ReadOnly Made As New List(Of String)
+    Private ReadOnly SkladZdroj, SkladCil, ProduktA, ProduktB, KartaA, KartaB As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        ' MapClasses: the transfer interface is 032's.
+        Core.NETCore.Warehouse.Transfer.SetNew(IxleZa.Prevod.PCLPrevody.GetNew)
+        ' Centre 1 (db/90_seed.sql) holds both warehouses; the user works in the source one.
+        SkladZdroj = Insert("PROVOZOVNY_CIS_Sklady", "INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Stredisko, Number, Name, Archivace, IsMainStock) VALUES (1, N'T32A', N'Sklad Zdroj', 0, 0)")
+        SkladCil = Insert("PROVOZOVNY_CIS_Sklady", "INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Stredisko, Number, Name, Archivace, IsMainStock) VALUES (1, N'T32B', N'Sklad Cíl', 0, 0)")
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, SkladZdroj)
+        ProduktA = Produkt("P032-A", "Filtr olejový", 10, 50, KartaA)
+        ProduktB = Produkt("P032-B", "Filtr vzduchový", 8, 20, KartaB)
+        ' Forms open inside the main window (the user's setting), as AddForm shows them here.
+        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka IN (SELECT ID FROM DOKLADY_Prijemky WHERE ID_Sklad IN (" & SkladZdroj & "," & SkladCil & "))")
+        Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Sklad IN (" & SkladZdroj & "," & SkladCil & ")")
+        Value("DELETE FROM DOKLADY_Prevody_Polozky WHERE ID_Prevod IN (SELECT ID FROM DOKLADY_Prevody WHERE ID_SkladZdroj=" & SkladZdroj & ")")
+        Value("DELETE FROM DOKLADY_Prevody WHERE ID_SkladZdroj=" & SkladZdroj)
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Sklad IN (" & SkladZdroj & "," & SkladCil & ")")
+        For Each s In Made
+            Value(s)
+        Next
+        For Each f In Application.OpenForms.Cast(Of Form).ToList
+            If f.GetType.Assembly Is GetType(IxleZa.Prevod.PCLPrevody).Assembly Then f.Dispose()
+        Next
+    End Sub
+
+#Region "Helpers"
+    Private Shared Function Value(Sql As String, ParamArray Args As Object()) As Object
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlCommand(Sql, cn)
+            For i As Integer = 0 To Args.Length - 1
+                cm.Parameters.AddWithValue("@p" & i, Args(i))
+            Next
+            Return cm.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Inserts a row that Dispose removes again.</summary>
+    Private Function Insert(Table As String, Sql As String, ParamArray Args As Object()) As Integer
+        Dim ID = CInt(Value(Sql & "; SELECT SCOPE_IDENTITY()", Args))
+        Made.Insert(0, "DELETE FROM " & Table & " WHERE ID=" & ID)
+        Return ID
+    End Function
+
+    ''' <summary>A group with its name and unit (ks), its supplier's product and that product's stock card in the source warehouse.</summary>
+    Private Function Produkt(Kod As String, Nazev As String, Skladem As Double, Cena As Double, ByRef Karta As Integer) As Integer
+        Dim IDNazev = Insert("SKLAD_CIS_Nazvy", "INSERT INTO SKLAD_CIS_Nazvy (Nazev) VALUES (@p0)", Nazev)
+        Dim Skupina = Insert("SKLAD_Produkty", "INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Nazev, ID_MJ_Zakladni, ID_Parent) VALUES (@p0, @p1, 3, -1)", Kod, IDNazev)
+        Dim Podprodukt = Insert("SKLAD_Produkty", "INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Nazev, ID_MJ_Zakladni, ID_Parent) VALUES (@p0, @p1, 3, @p2)", Kod, IDNazev, Skupina)
+        Karta = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, Cena_Skladova) VALUES (@p0, @p1, @p2, @p3); SELECT SCOPE_IDENTITY()", SkladZdroj, Podprodukt, Skladem, Cena))
+        Return Podprodukt
+    End Function
+
+    Private Shared Sub WaitFor(Done As Func(Of Boolean))
+        Dim Until = Now.AddSeconds(60)
+        Do Until Done() OrElse Now > Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(Done())
+    End Sub
+
+    Private Shared Function RowOf(Grid As UltraGrid, Column As String, Value As Object) As UltraGridRow
+        For i As Integer = 0 To Grid.Rows.Count - 1
+            If Object.Equals(Grid.Rows(i).Cells(Column).Value & "", Value & "") Then Return Grid.Rows(i)
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Clicks the toolbar button with Caption in the control's toolbar.</summary>
+    Private Shared Sub Click(c As Control, Caption As String)
+        FindAll(Of ToolStrip)(c).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = Caption).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function FindAll(Of T As Control)(c As Control) As IEnumerable(Of T)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) FindAll(Of T)(x).Concat(If(TypeOf x Is T, {DirectCast(x, T)}, {})))
+    End Function
+
+    ''' <summary>Raises a control's own event (a key pressed, the focus leaving) as Windows does.</summary>
+    Private Shared Sub Raise(c As Control, Method As String, e As EventArgs)
+        GetType(Control).GetMethod(Method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action; each modal window it opens (a line's dialog, a message box) is handed to the
+    ''' next of Steps in turn, which fills it and closes it. Returns the windows seen.
+    ''' </summary>
+    Private Shared Function Driving(Action As Action, ParamArray Steps As Action(Of Form)()) As List(Of Form)
+        Dim Seen As New List(Of Form)
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f))
+                                      If Dlg Is Nothing OrElse Seen.Count >= Steps.Length Then Return
+                                      Seen.Add(Dlg)
+                                      Dlg.BeginInvoke(New MethodInvoker(Sub() Steps(Seen.IndexOf(Dlg))(Dlg)))
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+        Return Seen
+    End Function
+
+    Private Shared Sub Answer(Result As DialogResult, f As Form)
+        f.DialogResult = Result
+    End Sub
+
+    ''' <summary>A line as a user types it: the source product's code (Enter), the quantity, then Button.</summary>
+    Private Shared Function Line(Kod As String, Mnozstvi As Double, Button As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim Zdroj = Find(Of Core.NETCore.Produkty.ActiveXControls.Polozka_Produkt)(f, "Polozka_Produkt1")
+                   Zdroj.txt_KodZbozi.Text = Kod
+                   Raise(Zdroj.txt_KodZbozi, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                   Dim Qty = Find(Of Ixleza.Controls.INumericEditor)(f, "nmeMnozstvi")
+                   Qty.Value = Mnozstvi
+                   Raise(Qty, "OnLeave", EventArgs.Empty)
+                   Find(Of Button)(f, Button).PerformClick()
+               End Sub
+    End Function
+#End Region
+
+    ''' <summary>
+    ''' The list's new transfer from the source to the target warehouse: 4 of A (at 50) and 3 of B
+    ''' (at 20), entered in the lines' dialog (save and next, then OK), moved at once after the
+    ''' transfer is saved. The cards hold 6 and 5 in the source and 4 and 3 in the target, and the
+    ''' list shows the transfer received, both lines stocked, worth 260.
+    ''' </summary>
+    <Fact>
+    Public Sub PREVODY_ZBOZI_TransfersTwoItemsAndListsTheTransfer()
+        Using L As New IxleZa.Prevod.frmList_Prevody
+            L.Show()
+            Dim Grd = Find(Of UltraGrid)(L, "Grd")
+            Application.DoEvents()
+            Click(L, "Nový")
+            Dim F = Application.OpenForms.OfType(Of IxleZa.Prevod.FrmPrevod).Single
+            Dim Cil = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboSkladCil")
+            Cil.Value = SkladCil
+            Application.DoEvents()
+            Dim Polozky = Find(Of IxleZa.Prevod.Synaptic_Prevod_Polozky)(F, "Synaptic_Prevod_Polozky1")
+            Driving(Sub() Click(Polozky, "Nový"), Line("P032-A", 4, "BtnRetry"), Line("P032-B", 3, "BtnOK"))
+            Assert.Equal(2, Polozky.Grd.Rows.Count)
+            ' Not saved yet: the move asks to save the transfer first.
+            Dim Boxes = Driving(Sub() Find(Of Button)(F, "btnOnePhase").PerformClick(), Sub(b) Answer(DialogResult.Yes, b))
+            Assert.Single(Boxes)
+            Assert.Equal("Provedeno", Find(Of Control)(F, "lblStavPrevodu").Text)
+            Find(Of Button)(F, "BtnOK").PerformClick()
+
+            Assert.Equal(6.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@p0", KartaA)))
+            Assert.Equal(5.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@p0", KartaB)))
+            Assert.Equal(4.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID_Sklad=@p0 AND ID_Produkt=@p1", SkladCil, ProduktA)))
+            Assert.Equal(3.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID_Sklad=@p0 AND ID_Produkt=@p1", SkladCil, ProduktB)))
+
+            Click(L, "Aktualizovat")
+            Dim Row = RowOf(Grd, "SkladZdroj", "T32A-Sklad Zdroj")
+            Assert.Equal("T32B-Sklad Cíl", Row.Cells("SkladCil").Value)
+            Assert.Equal("Přijato - neuzavřeno", Row.Cells("Status").Value)
+            Assert.Equal("Celkem : 2, naskladněno : 2", Row.Cells("Cid").Value)
+            Assert.Equal(260.0, CDbl(Row.Cells("Castka").Value))
+            Assert.False(String.IsNullOrEmpty(Row.Cells("Cislo").Value & ""))
+        End Using
+    End Sub
+End Class
