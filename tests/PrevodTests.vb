@@ -141,6 +141,24 @@ Public Class PrevodTests
                    Find(Of Button)(f, Button).PerformClick()
                End Sub
     End Function
+
+    ''' <summary>The list's new transfer (toolbar 'Nový') with the target warehouse picked; its lines' panel.</summary>
+    Private Function NovyPrevod(L As Form, ByRef Polozky As IxleZa.Prevod.Synaptic_Prevod_Polozky) As IxleZa.Prevod.FrmPrevod
+        Click(L, "Nový")
+        Dim F = Application.OpenForms.OfType(Of IxleZa.Prevod.FrmPrevod).Single
+        Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboSkladCil").Value = SkladCil
+        Application.DoEvents()
+        Polozky = Find(Of IxleZa.Prevod.Synaptic_Prevod_Polozky)(F, "Synaptic_Prevod_Polozky1")
+        Return F
+    End Function
+
+    Private Shared Function Skladem(IDSklad As Integer, IDProdukt As Integer) As Double
+        Return CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID_Sklad=@p0 AND ID_Produkt=@p1", IDSklad, IDProdukt))
+    End Function
+
+    Private Sub Na(IDSklad As Integer)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, IDSklad)
+    End Sub
 #End Region
 
     ''' <summary>
@@ -153,14 +171,9 @@ Public Class PrevodTests
     Public Sub PREVODY_ZBOZI_TransfersTwoItemsAndListsTheTransfer()
         Using L As New IxleZa.Prevod.frmList_Prevody
             L.Show()
-            Dim Grd = Find(Of UltraGrid)(L, "Grd")
             Application.DoEvents()
-            Click(L, "Nový")
-            Dim F = Application.OpenForms.OfType(Of IxleZa.Prevod.FrmPrevod).Single
-            Dim Cil = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboSkladCil")
-            Cil.Value = SkladCil
-            Application.DoEvents()
-            Dim Polozky = Find(Of IxleZa.Prevod.Synaptic_Prevod_Polozky)(F, "Synaptic_Prevod_Polozky1")
+            Dim Polozky As IxleZa.Prevod.Synaptic_Prevod_Polozky = Nothing
+            Dim F = NovyPrevod(L, Polozky)
             Driving(Sub() Click(Polozky, "Nový"), Line("P032-A", 4, "BtnRetry"), Line("P032-B", 3, "BtnOK"))
             Assert.Equal(2, Polozky.Grd.Rows.Count)
             ' Not saved yet: the move asks to save the transfer first.
@@ -169,18 +182,133 @@ Public Class PrevodTests
             Assert.Equal("Provedeno", Find(Of Control)(F, "lblStavPrevodu").Text)
             Find(Of Button)(F, "BtnOK").PerformClick()
 
-            Assert.Equal(6.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@p0", KartaA)))
-            Assert.Equal(5.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@p0", KartaB)))
-            Assert.Equal(4.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID_Sklad=@p0 AND ID_Produkt=@p1", SkladCil, ProduktA)))
-            Assert.Equal(3.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID_Sklad=@p0 AND ID_Produkt=@p1", SkladCil, ProduktB)))
+            Assert.Equal(6.0, Skladem(SkladZdroj, ProduktA))
+            Assert.Equal(5.0, Skladem(SkladZdroj, ProduktB))
+            Assert.Equal(4.0, Skladem(SkladCil, ProduktA))
+            Assert.Equal(3.0, Skladem(SkladCil, ProduktB))
 
             Click(L, "Aktualizovat")
-            Dim Row = RowOf(Grd, "SkladZdroj", "T32A-Sklad Zdroj")
+            Dim Row = RowOf(Find(Of UltraGrid)(L, "Grd"), "SkladZdroj", "T32A-Sklad Zdroj")
             Assert.Equal("T32B-Sklad Cíl", Row.Cells("SkladCil").Value)
             Assert.Equal("Přijato - neuzavřeno", Row.Cells("Status").Value)
             Assert.Equal("Celkem : 2, naskladněno : 2", Row.Cells("Cid").Value)
             Assert.Equal(260.0, CDbl(Row.Cells("Castka").Value))
             Assert.False(String.IsNullOrEmpty(Row.Cells("Cislo").Value & ""))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A line of 12 of A, whose source card holds 10, is refused: the dialog says so and stays open,
+    ''' and cancelled it leaves no line. The new transfer cancelled leaves no transfer.
+    ''' </summary>
+    <Fact>
+    Public Sub PREVODY_ZBOZI_ALineBeyondTheSourceStockIsRefused()
+        Using L As New IxleZa.Prevod.frmList_Prevody
+            L.Show()
+            Application.DoEvents()
+            Dim Polozky As IxleZa.Prevod.Synaptic_Prevod_Polozky = Nothing
+            Dim F = NovyPrevod(L, Polozky)
+            Dim Dlg As Form = Nothing
+            Dim Zustal As Boolean = False
+            Dim Seen = Driving(Sub() Click(Polozky, "Nový"),
+                               Sub(f1)
+                                   Dlg = f1
+                                   Line("P032-A", 12, "BtnOK")(f1)
+                               End Sub,
+                               Sub(b)
+                                   Answer(DialogResult.OK, b)
+                                   Dlg.BeginInvoke(New MethodInvoker(Sub()
+                                                                         Zustal = Dlg.Visible
+                                                                         Find(Of Button)(Dlg, "BtnStorno").PerformClick()
+                                                                     End Sub))
+                               End Sub)
+            Assert.Equal(2, Seen.Count)
+            Assert.True(Zustal)
+            Assert.Equal(0, Polozky.Grd.Rows.Count)
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Prevody_Polozky WHERE Z_ID_Sklad=@p0", SkladZdroj)))
+            Assert.Equal(10.0, Skladem(SkladZdroj, ProduktA))
+            Find(Of Button)(F, "BtnStorno").PerformClick()
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Prevody WHERE ID_SkladZdroj=@p0 OR ID_SkladCil=@p0", SkladZdroj)))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' In two phases: the issue takes 4 of A off the source (the list shows it on its way, and
+    ''' refuses to delete it); the receipt is written only at the target warehouse, where 3 arrive;
+    ''' the correction, at the source, books the missing 1 back on the source card.
+    ''' </summary>
+    <Fact>
+    Public Sub PREVODY_ZBOZI_TwoPhasesReceiveWhatArrivedAndTheCorrectionReturnsTheRest()
+        Using L As New IxleZa.Prevod.frmList_Prevody
+            L.Show()
+            Application.DoEvents()
+            Dim Polozky As IxleZa.Prevod.Synaptic_Prevod_Polozky = Nothing
+            Dim F = NovyPrevod(L, Polozky)
+            Driving(Sub() Click(Polozky, "Nový"), Line("P032-A", 4, "BtnOK"))
+            Driving(Sub() Find(Of Button)(F, "btnPhase1").PerformClick(), Sub(b) Answer(DialogResult.Yes, b))
+            Assert.Equal(6.0, Skladem(SkladZdroj, ProduktA))
+            Assert.Equal("Vyskladněno (na cestě)", Find(Of Control)(F, "lblStavPrevodu").Text)
+
+            Click(L, "Aktualizovat")
+            Dim Grd = Find(Of UltraGrid)(L, "Grd")
+            Dim Row = RowOf(Grd, "SkladZdroj", "T32A-Sklad Zdroj")
+            Assert.Equal("Vyskladněno (na cestě)", Row.Cells("Status").Value)
+            Grd.Selected.Rows.Clear()
+            Row.Selected = True
+            Assert.Single(Driving(Sub() Click(L, "Odstranit"), Sub(b) Answer(DialogResult.OK, b)))
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM DOKLADY_Prevody WHERE ID_SkladZdroj=@p0", SkladZdroj)))
+
+            ' At the source warehouse the receipt is refused.
+            Assert.Single(Driving(Sub() Find(Of Button)(F, "btnPhase2").PerformClick(), Sub(b) Answer(DialogResult.OK, b)))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Karty WHERE ID_Sklad=@p0 AND MJ_FIFO>0", SkladCil)))
+            Na(SkladCil)
+            Driving(Sub() Find(Of Button)(F, "btnPhase2").PerformClick(),
+                    Sub(c)
+                        Dim Lst = Find(Of Ixleza.Controls.IListView)(c, "lstCarModels")
+                        Lst.Items(0).Selected = True
+                        Raise(Lst, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                        Find(Of Button)(c, "BtnOK").PerformClick()
+                    End Sub,
+                    Sub(e)
+                        Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(e, "nmPrijem").Value = 3
+                        Find(Of Button)(e, "BtnOK").PerformClick()
+                    End Sub)
+            Assert.Equal(3.0, Skladem(SkladCil, ProduktA))
+            Assert.True(Find(Of Button)(F, "btnKorekce").Enabled)
+
+            Na(SkladZdroj)
+            Driving(Sub() Find(Of Button)(F, "btnKorekce").PerformClick(), Sub(c) Find(Of Button)(c, "BtnOK").PerformClick())
+            Assert.Equal(7.0, Skladem(SkladZdroj, ProduktA))
+            Assert.False(Find(Of Button)(F, "btnKorekce").Enabled)
+            F.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Menu key PREHLED_VYROBY: a production order of 5 of a product at 120 is listed with its type,
+    ''' state, product, unit and total; deleted from the list, it is gone.
+    ''' </summary>
+    <Fact>
+    Public Sub PREHLED_VYROBY_ListsTheProductionOrders()
+        Dim Skupina = CInt(Value("SELECT ID_Parent FROM SKLAD_Produkty WHERE ID=@p0", ProduktA))
+        Dim ID = Insert("DOKLADY_Vyroba", "INSERT INTO DOKLADY_Vyroba (Cislo, ID_Typ, Valid, Datum, ID_Produkt, Mnozstvi, Cena_MJ) VALUES (N'V032-1', 3, 0, GETDATE(), @p0, 5, 120)", Skupina)
+        Using L As New IxleZa.Prevod.FLVyroba
+            L.Show()
+            Application.DoEvents()
+            Dim Grd = Find(Of UltraGrid)(L, "IxleZaGrid1")
+            Dim Row = RowOf(Grd, "Cislo", "V032-1")
+            Assert.Equal("Výroba", Row.Cells("TypVyroby").Value)
+            Assert.Equal("Zahájeno", Row.Cells("ProduceState").Value)
+            Assert.Equal("P032-A", Row.Cells("KodVyrobku").Value)
+            Assert.Equal("Filtr olejový", Row.Cells("Nazev").Value)
+            Assert.Equal("ks", Row.Cells("MJednotka").Value)
+            Assert.Equal(600.0, CDbl(Row.Cells("CenaCelkem").Value))
+
+            Grd.Selected.Rows.Clear()
+            Row.Selected = True
+            Driving(Sub() Click(L, "Odstranit"), Sub(b) Answer(DialogResult.Yes, b))
+            Assert.Null(RowOf(Grd, "Cislo", "V032-1"))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Vyroba WHERE ID=@p0", ID)))
         End Using
     End Sub
 End Class

@@ -208,6 +208,8 @@ Public Class FrmPrevod
                 e.Cancel = True
             End If
         End If
+        ' A new transfer closed without saving removes its row, as a new line does in Polozka.
+        If DialogResult = Windows.Forms.DialogResult.Cancel AndAlso AddNewMode Then DeleteOnCancelNew()
     End Sub
 
 #End Region
