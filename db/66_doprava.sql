@@ -99,7 +99,8 @@ GO
 -- the last number used.
 CREATE TABLE DOKLADY_CiselneRady (
     ID int IDENTITY(1,1) PRIMARY KEY,
-    DocumentType int NULL,
+    DruhDokladu int NULL,
+    ID_Stredisko int NULL,
     Predpona nvarchar(10) NULL,
     PocetMist int NULL,
     Posledni int NULL
@@ -134,5 +135,5 @@ SET IDENTITY_INSERT DOPRAVA_CIS_SeznamDoprav ON
 INSERT INTO DOPRAVA_CIS_SeznamDoprav (ID, NazevDopravy, Popis, Tisknout_Slozenku, DotazNa_CarovyKod) VALUES (1, N'Vlastní doprava', N'Rozvoz vlastními vozy', 0, 0)
 SET IDENTITY_INSERT DOPRAVA_CIS_SeznamDoprav OFF
 GO
-INSERT INTO DOKLADY_CiselneRady (DocumentType, Predpona, PocetMist, Posledni) VALUES (800001, N'NL', 6, 0)
+INSERT INTO DOKLADY_CiselneRady (DruhDokladu, Predpona, PocetMist, Posledni) VALUES (800001, N'NL', 6, 0)
 GO

@@ -1,9 +1,10 @@
 Namespace NETCore.DocumentSeries.Enums
 ''' <summary>
-''' Druh dokladu, podle ktereho se vybira ciselna rada (DOKLADY_CiselneRady.DocumentType).
+''' Druh dokladu, podle ktereho se vybira ciselna rada (DOKLADY_CiselneRady.DruhDokladu).
 ''' </summary>
 Public Enum DocumentType
     NakladoveListDoprava = 800001
     Code_NakladovyListPokladnySkladovy = 800002
+    Synaptic_Prevod = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Prevod
 End Enum
 End Namespace
