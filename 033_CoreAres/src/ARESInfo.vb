@@ -114,7 +114,7 @@ Public Class ARESInfo
                 ' Zkusime stahovat data
                 'odp=xml (der xml dokument holen) darv_bas.cgi vs. darv_or.cgi
 
-                Dim strHTMLpage As String = GetHTMLPage("http://wwwinfo.mfcr.cz/cgi-bin/ares/darv_or.cgi?ICO=" + IC + "&odp=html&jazyk=cz&xml=true", System.Text.Encoding.UTF8, False, "", 0, "", "", "")
+                Dim strHTMLpage As String = GetHTMLPage(ServiceAddress.Ares("http://wwwinfo.mfcr.cz/cgi-bin/ares/darv_or.cgi?ICO=" + IC + "&odp=html&jazyk=cz&xml=true"), System.Text.Encoding.UTF8, False, "", 0, "", "", "")
                 Dim xmlDoc As New XmlDocument
                 ' With no resolver, LoadXml fetches no external DTDs or entities while parsing the
                 ' downloaded text.
@@ -464,7 +464,7 @@ Public Class ARESInfo
         ' Zkusime stahovat data
         'odp=xml (der xml dokument holen) darv_bas.cgi vs. darv_or.cgi
         Try
-            Dim strHTMLpage As String = GetHTMLPage("http://wwwinfo.mfcr.cz/cgi-bin/ares/darv_or.cgi?ICO=" + ICO_OR + "&odp=html&jazyk=cz&xml=true", System.Text.Encoding.UTF8, False, "", 0, "", "", "")
+            Dim strHTMLpage As String = GetHTMLPage(ServiceAddress.Ares("http://wwwinfo.mfcr.cz/cgi-bin/ares/darv_or.cgi?ICO=" + ICO_OR + "&odp=html&jazyk=cz&xml=true"), System.Text.Encoding.UTF8, False, "", 0, "", "", "")
             Dim xmlDoc As New XmlDocument
             xmlDoc.XmlResolver = Nothing
             Dim str1 As String = strHTMLpage.Replace(":", "_")
@@ -506,7 +506,7 @@ Public Class ARESInfo
     Private Function GetDIC(ByVal ICO As String) As String
         Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress(5, 4, "Načítání DIČ ... ")
         ' Zkusime stahovat data
-        Dim strHTMLpage As String = GetHTMLPage("http://wwwinfo.mfcr.cz/cgi-bin/ares/ares_es.cgi?ico=" + ICO, System.Text.Encoding.UTF8, False, "", 0, "", "", "")
+        Dim strHTMLpage As String = GetHTMLPage(ServiceAddress.Ares("http://wwwinfo.mfcr.cz/cgi-bin/ares/ares_es.cgi?ico=" + ICO), System.Text.Encoding.UTF8, False, "", 0, "", "", "")
         Try
             Dim xmlDoc As New XmlDocument
             xmlDoc.XmlResolver = Nothing

@@ -49,7 +49,7 @@ Partial Public Class FrmNastaveniDodavatele
             ' The reader is closed before the remaining loads, which all go through the same
             ' Connection.
             Database.Close(mySq, CMD)
-            CtlDeliveryTimes1.Nacist(ID, DeliveryTimeTypes.nedefinovany)
+            CtlDeliveryTimes1.Nacist(ID, DeliveryTimeTypes._NA)
 
             nmBarCodeStart.Value = BarCodes.NeplatneZnaky_Pocatek(ID)
             nmBarCodeEnd.Value = BarCodes.NeplatneZnaky_Konec(ID)

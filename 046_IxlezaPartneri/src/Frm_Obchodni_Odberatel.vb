@@ -19,7 +19,7 @@ Public Class Frm_Obchodni_Odberatel
         iIDPartner = IDPartner
 
         ' Set the caption and description of the main form bar 
-        ICaptionEditForm1.Description = Ixleza.Core.NETCore.Partneri.Partner.Nazev(iIDPartner)
+        ICaptionEditForm1.Description = Core.NETCore.Partneri.Partner.Nazev(iIDPartner)
         Me.Text = "Nastavení dopravy "
         TextDescription = ICaptionEditForm1.Description
 
@@ -51,7 +51,7 @@ Public Class Frm_Obchodni_Odberatel
             ' with (nolock) reads without waiting on locks and can see uncommitted changes.
             SQL_Query = "SELECT * from SYSTEM_Kontakty with (nolock) where ID=" & iIDPartner
 
-            SQLCommand = New SqlClient.SqlCommand(SQL_Query, Ixleza.Core.NETCore.Database.Connection)
+            SQLCommand = New SqlClient.SqlCommand(SQL_Query, Core.NETCore.Database.Connection)
             SQLreader = SQLCommand.ExecuteReader
             If SQLreader.Read Then
                 ' A DBNull column joined with "" gives "", and Val("") is 0, so null loads as
@@ -73,7 +73,7 @@ Public Class Frm_Obchodni_Odberatel
                 chkGEIS_SMSAvizo.Checked = IIf(Val(SQLreader("GEIS_SMSAvizo") & "") = 1, True, False)
                 chkGEIS_TelAvizo.Checked = IIf(Val(SQLreader("GEIS_TelAvizo") & "") = 1, True, False)
             End If
-            Ixleza.Core.NETCore.Database.Close(SQLreader, SQLCommand)
+            Core.NETCore.Database.Close(SQLreader, SQLCommand)
             ' Runs after the day checkboxes are set. Changing a checkbox fires Set_Tlacitka, which
             ' resets unchecked rows to index 0. Because Nacist2 clears, refills and selects the
             ' saved carriers afterwards, the saved choice for those rows is kept.
@@ -81,7 +81,7 @@ Public Class Frm_Obchodni_Odberatel
 
 
         Catch ex As Exception
-            Ixleza.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
 
         ' Placed after the Try/Catch so the cursor is restored after both success and a handled
@@ -106,7 +106,7 @@ Public Class Frm_Obchodni_Odberatel
         Dim SQLreader As SqlClient.SqlDataReader
         SQL_Query = "SELECT * from SYSTEM_Kontakty where ID=" & iIDPartner
         Dim c As Integer
-        SQLCommand = New SqlClient.SqlCommand(SQL_Query, Ixleza.Core.NETCore.Database.Connection)
+        SQLCommand = New SqlClient.SqlCommand(SQL_Query, Core.NETCore.Database.Connection)
         SQLreader = SQLCommand.ExecuteReader
         If SQLreader.Read Then
             For c = 0 To CboDoprava_0.Items.Count - 1
@@ -171,7 +171,7 @@ Public Class Frm_Obchodni_Odberatel
             chkGEIS_TelAvizo.Checked = IIf(Val(SQLreader("GEIS_TelAvizo") & "") = 1, True, False)
 
         End If
-        Ixleza.Core.NETCore.Database.Close(SQLreader, SQLCommand)
+        Core.NETCore.Database.Close(SQLreader, SQLCommand)
 
     End Sub
 
@@ -224,11 +224,11 @@ Public Class Frm_Obchodni_Odberatel
                             "WHERE           ID=" & iIDPartner
 
 
-            SQLCommand = New SqlClient.SqlCommand(SQL_Query, Ixleza.Core.NETCore.Database.Connection)
+            SQLCommand = New SqlClient.SqlCommand(SQL_Query, Core.NETCore.Database.Connection)
             SQLCommand.ExecuteNonQuery()
-            Ixleza.Core.NETCore.Database.Close(SQLCommand)
+            Core.NETCore.Database.Close(SQLCommand)
         Catch ex As Exception
-            Ixleza.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
         Application.DoEvents()
         Me.Cursor = Cursors.Default
@@ -373,7 +373,7 @@ Public Class Frm_Obchodni_Odberatel
         Dim SQLCommand As SqlClient.SqlCommand
         Dim SQLreader As SqlClient.SqlDataReader
         SQL_Query = "SELECT * from SYSTEM_Kontakty where Je_Provozovna=1 and ID_Centraly=" & iIDPartner
-        SQLCommand = New SqlClient.SqlCommand(SQL_Query, Ixleza.Core.NETCore.Database.Connection)
+        SQLCommand = New SqlClient.SqlCommand(SQL_Query, Core.NETCore.Database.Connection)
         SQLreader = SQLCommand.ExecuteReader
         While SQLreader.Read
             CboKamDodat_0.Items.Add(Val(SQLreader("ID") & ""), Trim(SQLreader("NazevFirmy") & "") & " : " & Trim(SQLreader("Mesto") & ""))
@@ -385,7 +385,7 @@ Public Class Frm_Obchodni_Odberatel
             CboKamDodat_6.Items.Add(Val(SQLreader("ID") & ""), Trim(SQLreader("NazevFirmy") & "") & " : " & Trim(SQLreader("Mesto") & ""))
             CboKamDodat_7.Items.Add(Val(SQLreader("ID") & ""), Trim(SQLreader("NazevFirmy") & "") & " : " & Trim(SQLreader("Mesto") & ""))
         End While
-        Ixleza.Core.NETCore.Database.Close(SQLreader, SQLCommand)
+        Core.NETCore.Database.Close(SQLreader, SQLCommand)
         CboKamDodat_0.SelectedIndex = 0
         CboKamDodat_1.SelectedIndex = 0
         CboKamDodat_2.SelectedIndex = 0
@@ -423,7 +423,7 @@ Public Class Frm_Obchodni_Odberatel
             ' Only groups whose zakazat is 0 or null are listed. A saved group that has since been
             ' disabled finds no match on load, so its row stays on the -1 entry and the next save
             ' writes -1.
-            SQLCommand = New SqlClient.SqlCommand("SELECT * from DOPRAVA_CIS_SkupinyDoprav where isnull(zakazat,0)=0 order by NazevDopravy", Ixleza.Core.NETCore.Database.Connection)
+            SQLCommand = New SqlClient.SqlCommand("SELECT * from DOPRAVA_CIS_SkupinyDoprav where isnull(zakazat,0)=0 order by NazevDopravy", Core.NETCore.Database.Connection)
             SQLreader = SQLCommand.ExecuteReader
             While SQLreader.Read
                 CboDoprava_0.Items.Add(SQLreader("ID"), Trim(SQLreader("NazevDopravy") & ""))
@@ -435,7 +435,7 @@ Public Class Frm_Obchodni_Odberatel
                 CboDoprava_6.Items.Add(SQLreader("ID"), Trim(SQLreader("NazevDopravy") & ""))
                 CboDoprava_7.Items.Add(SQLreader("ID"), Trim(SQLreader("NazevDopravy") & ""))
             End While
-            Ixleza.Core.NETCore.Database.Close(SQLreader, SQLCommand)
+            Core.NETCore.Database.Close(SQLreader, SQLCommand)
             CboDoprava_0.SelectedIndex = 0
             CboDoprava_1.SelectedIndex = 0
             CboDoprava_2.SelectedIndex = 0
@@ -448,7 +448,7 @@ Public Class Frm_Obchodni_Odberatel
         Catch ex As Exception
             ' Errors here are reported and swallowed, which can leave the carrier combos empty for
             ' the caller.
-            Ixleza.Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
     End Sub
 

@@ -4,17 +4,17 @@ Imports Infragistics.Win.Misc
 Imports Infragistics.Win.UltraWinEditors
 Imports Ixleza.Controls
 Imports Ixleza.Controls.Enums
-Imports Ixleza.Core.Setting.Entity
+Imports Core.Setting.Entity
 Imports Ixleza.Websluzby.Filozofie
 Imports Ixleza.Controls.Ciselniky
 Imports Core.Ini
-Imports Ixleza.Core.Setting
+Imports Core.Setting
 Imports Ixleza.CoreShared
-Imports Ixleza.Core.Entity
+Imports Core.Entity
 Imports System.Windows.Forms
-Imports Ixleza.Core
+Imports Core
 Imports Ixleza.Websluzby.Downloadery
-Imports Ixleza.Core.Login
+Imports Core.Login
 
 Partial Public Class Karta_Sidlo
     Inherits NForm

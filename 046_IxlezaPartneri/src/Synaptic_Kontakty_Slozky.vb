@@ -2,9 +2,9 @@ Imports Ixleza.Controls
 Imports Infragistics.Win.UltraWinToolbars
 Imports Infragistics.Win.UltraWinTree
 Imports System.Data.SqlClient
-Imports Ixleza.Core.NETCore.UI.ErrorHandler
-Imports Ixleza.Core.NETCore
-Imports Ixleza.Core
+Imports Core.NETCore.UI.ErrorHandler
+Imports Core.NETCore
+Imports Core
 Imports Ixleza.Controls.TSaver
 Imports Infragistics.Win
 Imports Ixleza.Controls.UI
@@ -105,7 +105,7 @@ Public Class Synaptic_Kontakty_Slozky
     Public Sub Nacist(ByVal IDPartner As Integer)
         ' A separate company scopes folders to its own stredisko. Otherwise -1 selects folders
         ' with no stredisko.
-        If Ixleza.Core.NETCore.Strediska.Stredisko.SamostatnaFirma(CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko) Then
+        If Core.NETCore.Strediska.Stredisko.SamostatnaFirma(CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko) Then
             iIDStredisko = CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko
         Else
             iIDStredisko = -1
@@ -338,7 +338,7 @@ Public Class Synaptic_Kontakty_Slozky
         If UltraTree1.SelectedNodes.Count > 0 Then
             ' This only updates the row for _id. If no such row exists, nothing is stored, yet the
             ' tree still shows the new node.
-            Dim _id As Integer = Ixleza.Core.NETCore.Database.NewID("SYSTEM_KONTAKTY_Slozky")
+            Dim _id As Integer = Core.NETCore.Database.NewID("SYSTEM_KONTAKTY_Slozky")
             Dim _command As New SqlCommand("UPDATE SYSTEM_KONTAKTY_Slozky SET ID_Parent=" & UltraTree1.SelectedNodes(0).Key & " , Nazev='Nová složka', ID_Stredisko=" & iIDStredisko & " WHERE ID=" & _id, Database.Connection)
             _command.ExecuteNonQuery()
             Database.Close(_command)

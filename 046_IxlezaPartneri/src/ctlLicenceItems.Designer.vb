@@ -50,7 +50,7 @@ Partial Class ctlLicenceItems
         Dim Appearance5 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance("DR", 1705964176)
         Dim UltraGridBand1 As Infragistics.Win.UltraWinGrid.UltraGridBand = New Infragistics.Win.UltraWinGrid.UltraGridBand("Band 0", -1)
         Dim Appearance6 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
-        Dim PagingInfo1 As Ixleza.Core.IxleZaGrid.PagingInfo = New Ixleza.Core.IxleZaGrid.PagingInfo()
+        Dim PagingInfo1 As Core.IxleZaGrid.PagingInfo = New Core.IxleZaGrid.PagingInfo()
         Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ctlLicenceItems))
         Me._Obrolin_Tasks_Seznam_Toolbars_Dock_Area_Top = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
@@ -58,9 +58,9 @@ Partial Class ctlLicenceItems
         Me._Obrolin_Tasks_Seznam_Toolbars_Dock_Area_Bottom = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me._Obrolin_Tasks_Seznam_Toolbars_Dock_Area_Left = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me._Obrolin_Tasks_Seznam_Toolbars_Dock_Area_Right = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
-        Me.Grd = New Ixleza.Core.IxleZaGrid()
+        Me.Grd = New Core.IxleZaGrid()
         Me.UltraDataSource1 = New Infragistics.Win.UltraWinDataSource.UltraDataSource(Me.components)
-        Me.CtlVzhled1 = New Ixleza.Core.ctlVzhled()
+        Me.CtlVzhled1 = New Core.ctlVzhled()
         CType(Me.UltraToolbarsManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Grd, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UltraDataSource1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -223,7 +223,7 @@ Partial Class ctlLicenceItems
         PagingInfo1.Rows = 0
         Me.Grd.Pager = PagingInfo1
         Me.Grd.PagerEnabled = False
-        Me.Grd.ProgressIndicator = Ixleza.Core.IxleZaGrid.ProgressIndicatorType.Granular
+        Me.Grd.ProgressIndicator = Core.IxleZaGrid.ProgressIndicatorType.Granular
         Me.Grd.RowIndicatorCondition_Black = -1
         Me.Grd.RowIndicatorCondition_Blue = -1
         Me.Grd.RowIndicatorCondition_BlueDark = -1
@@ -292,12 +292,12 @@ Partial Class ctlLicenceItems
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Grd As Ixleza.Core.IxleZaGrid
+    Friend WithEvents Grd As Core.IxleZaGrid
     Friend WithEvents UltraToolbarsManager1 As Ixleza.Controls.IToolbar
     Friend WithEvents _Obrolin_Tasks_Seznam_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _Obrolin_Tasks_Seznam_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _Obrolin_Tasks_Seznam_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _Obrolin_Tasks_Seznam_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
-    Friend WithEvents CtlVzhled1 As Ixleza.Core.ctlVzhled
+    Friend WithEvents CtlVzhled1 As Core.ctlVzhled
     Friend WithEvents UltraDataSource1 As Infragistics.Win.UltraWinDataSource.UltraDataSource
 End Class

@@ -1,4 +1,4 @@
-Imports Ixleza.Core.NETCore.UI
+Imports Core.NETCore.UI
 
 
 Public Class ctlLicenceItems

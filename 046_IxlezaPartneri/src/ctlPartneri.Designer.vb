@@ -23,7 +23,7 @@ Partial Class ctlPartneri
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ctlPartneri))
-        Dim PagingInfo1 As Ixleza.Core.IxleZaGrid.PagingInfo = New Ixleza.Core.IxleZaGrid.PagingInfo()
+        Dim PagingInfo1 As Core.IxleZaGrid.PagingInfo = New Core.IxleZaGrid.PagingInfo()
         Dim UltraToolbar1 As Infragistics.Win.UltraWinToolbars.UltraToolbar = New Infragistics.Win.UltraWinToolbars.UltraToolbar("UltraToolbar1")
         Dim PopupMenuTool1 As Infragistics.Win.UltraWinToolbars.PopupMenuTool = New Infragistics.Win.UltraWinToolbars.PopupMenuTool("pmnTools")
         Dim PopupMenuTool2 As Infragistics.Win.UltraWinToolbars.PopupMenuTool = New Infragistics.Win.UltraWinToolbars.PopupMenuTool("GroupSetting2")
@@ -106,8 +106,8 @@ Partial Class ctlPartneri
         Dim Appearance24 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel1_Fill_Panel = New Infragistics.Win.Misc.UltraPanel()
-        Me.Grd = New Ixleza.Core.IxleZaGrid()
-        Me.AxGridInfo1 = New Ixleza.Core.AXGridInfo()
+        Me.Grd = New Core.IxleZaGrid()
+        Me.AxGridInfo1 = New Core.AXGridInfo()
         Me._Panel1_Toolbars_Dock_Area_Left = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me.IToolbar1 = New Ixleza.Controls.IToolbar()
         Me._Panel1_Toolbars_Dock_Area_Right = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
@@ -116,7 +116,7 @@ Partial Class ctlPartneri
         Me.UltraSplitter1 = New Infragistics.Win.Misc.UltraSplitter()
         Me.ctlPartneri_Fill_Panel = New Infragistics.Win.Misc.UltraPanel()
         Me.Synaptic_Kontakty_Slozky1 = New Ixleza.Partneri.Synaptic_Kontakty_Slozky()
-        Me.IxlezaCaption1 = New Ixleza.Core.IxlezaCaption()
+        Me.IxlezaCaption1 = New Core.IxlezaCaption()
         Me.Panel1.SuspendLayout()
         Me.Panel1_Fill_Panel.ClientArea.SuspendLayout()
         Me.Panel1_Fill_Panel.SuspendLayout()
@@ -190,7 +190,7 @@ Partial Class ctlPartneri
         PagingInfo1.Rows = 0
         Me.Grd.Pager = PagingInfo1
         Me.Grd.PagerEnabled = False
-        Me.Grd.ProgressIndicator = Ixleza.Core.IxleZaGrid.ProgressIndicatorType.BackgroundCircle
+        Me.Grd.ProgressIndicator = Core.IxleZaGrid.ProgressIndicatorType.BackgroundCircle
         Me.Grd.RowIndicatorCondition_Black = -1
         Me.Grd.RowIndicatorCondition_Blue = -1
         Me.Grd.RowIndicatorCondition_BlueDark = -1
@@ -466,7 +466,7 @@ Partial Class ctlPartneri
         Me.IxlezaCaption1.DateFromChecked = False
         Me.IxlezaCaption1.DateTo = New Date(2016, 3, 22, 11, 49, 47, 928)
         Me.IxlezaCaption1.DateToChecked = False
-        Me.IxlezaCaption1.DefaultSearchMode = Ixleza.Core.Enums.MetodaHledani.hsContains
+        Me.IxlezaCaption1.DefaultSearchMode = Core.Enums.MetodaHledani.hsContains
         Me.IxlezaCaption1.Description = ""
         Me.IxlezaCaption1.Dock = System.Windows.Forms.DockStyle.Top
         Me.IxlezaCaption1.Image = My.Resources.Resources.Business_Partners_Blue_Female_Blue_Male
@@ -475,9 +475,9 @@ Partial Class ctlPartneri
         Me.IxlezaCaption1.NavigatedGrid = Nothing
         Me.IxlezaCaption1.SearchText = ""
         Me.IxlezaCaption1.Size = New System.Drawing.Size(1108, 48)
-        Me.IxlezaCaption1.StartDateRange = Ixleza.Core.IxlezaCaption.StartDateRanges.srAktualniMesic
+        Me.IxlezaCaption1.StartDateRange = Core.IxlezaCaption.StartDateRanges.srAktualniMesic
         Me.IxlezaCaption1.TabIndex = 410
-        Me.IxlezaCaption1.TOPValue = Ixleza.Core.IxlezaCaption.TopSelectEnum.Top5000
+        Me.IxlezaCaption1.TOPValue = Core.IxlezaCaption.TopSelectEnum.Top5000
         Me.IxlezaCaption1.ViewBackButtonControl = False
         Me.IxlezaCaption1.ViewCaption = True
         Me.IxlezaCaption1.ViewDate = False
@@ -508,11 +508,11 @@ Partial Class ctlPartneri
 
     End Sub
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents IxlezaCaption1 As Ixleza.Core.IxlezaCaption
+    Friend WithEvents IxlezaCaption1 As Core.IxlezaCaption
     Friend WithEvents UltraSplitter1 As Infragistics.Win.Misc.UltraSplitter
     Friend WithEvents Synaptic_Kontakty_Slozky1 As Ixleza.Partneri.Synaptic_Kontakty_Slozky
-    Public WithEvents Grd As Ixleza.Core.IxleZaGrid
-    Friend WithEvents AxGridInfo1 As Ixleza.Core.AXGridInfo
+    Public WithEvents Grd As Core.IxleZaGrid
+    Friend WithEvents AxGridInfo1 As Core.AXGridInfo
     Friend WithEvents Panel1_Fill_Panel As Infragistics.Win.Misc.UltraPanel
     Friend WithEvents _Panel1_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents IToolbar1 As Ixleza.Controls.IToolbar

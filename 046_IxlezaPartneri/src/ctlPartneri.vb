@@ -1,7 +1,7 @@
 Option Strict Off
 
 Imports Ixleza.Controls
-Imports Ixleza.Core
+Imports Core
 Imports System.Reflection
 
 
@@ -15,7 +15,7 @@ Public Class ctlPartneri
     Private LoadedFolders As Boolean = False
     Private GridLoaded As Boolean = False
 
-    Private WithEvents SystemEvents As New Ixleza.Core.NETCore.Events.FormPrivateEventsHandler(True)
+    Private WithEvents SystemEvents As New Core.NETCore.Events.FormPrivateEventsHandler(True)
 
     Public Sub New()
         ' Toto volání je vyžadováno návrhářem formulářů.
@@ -629,7 +629,7 @@ Public Class ctlPartneri
     End Sub
 
 
-    Private Sub AxFindBar1_Find(ByVal e As Ixleza.Core.AXFindBar.FindEventRaiseBy)
+    Private Sub AxFindBar1_Find(ByVal e As Core.AXFindBar.FindEventRaiseBy)
         Nacist()
     End Sub
 
@@ -650,7 +650,7 @@ Public Class ctlPartneri
                     Nacist()
                 Case "Export"
                     If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(Core.NETCore.Enums.Core.Opravneni.Export_Naklady) Then Exit Sub
-                    Ixleza.Core.NETCore.Exporting.DataExporter.ExportGrid(Grd)
+                    Core.NETCore.Exporting.DataExporter.ExportGrid(Grd)
                 Case "CRMLocate"
                     Dim CRMLocate As New Ixleza.Partneri.frmCRMZarazeni(Grd.SelectedIDs)
                     ' On OK, the folder tree is reloaded as well as the grid, since folder
@@ -700,13 +700,13 @@ Public Class ctlPartneri
                     If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(Core.NETCore.Enums.Core.Opravneni.Zbozi_Mazani_Karet) Then Exit Sub
                     Dim newID As Integer
                     Dim i As Integer
-                    newID = Ixleza.Core.NETCore.Users.UI.List()
+                    newID = Core.NETCore.Users.UI.List()
                     ' A result below 1 means nothing was picked, and no row is changed.
                     If newID < 1 Then Exit Sub
                     ' One write per selected row, branch rows included, because Set_Tlacitka
                     ' leaves this tool enabled for them.
                     For i = 0 To Grd.Selected.Rows.Count - 1
-                        Ixleza.Core.NETCore.Partneri.Partner.IDVlastnik(Grd.Selected.Rows(i).Cells("ID").Value) = newID
+                        Core.NETCore.Partneri.Partner.IDVlastnik(Grd.Selected.Rows(i).Cells("ID").Value) = newID
                     Next
                     Ixleza.Controls.UI.MsgboxTranslated("Hotovo", MsgBoxStyle.Information, Nothing, "")
                     Nacist()
@@ -714,11 +714,11 @@ Public Class ctlPartneri
                     If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(Core.NETCore.Enums.Core.Opravneni.Nastaveni_Misto_Bez_Slev) Then Exit Sub
                     Dim newID As Integer
                     Dim i As Integer
-                    newID = Ixleza.Core.NETCore.PriceAreas.UI.List(-1)
+                    newID = Core.NETCore.PriceAreas.UI.List(-1)
                     ' A result below 1 means nothing was picked.
                     If newID < 1 Then Exit Sub
                     For i = 0 To Grd.Selected.Rows.Count - 1
-                        Ixleza.Core.NETCore.Partneri.Partner.CenovaOblast(Grd.Selected.Rows(i).Cells("ID").Value) = newID
+                        Core.NETCore.Partneri.Partner.CenovaOblast(Grd.Selected.Rows(i).Cells("ID").Value) = newID
                     Next
                     Ixleza.Controls.UI.MsgboxTranslated("Hotovo", MsgBoxStyle.Information, Nothing, "")
                     Nacist()
@@ -726,11 +726,11 @@ Public Class ctlPartneri
                     If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(Core.NETCore.Enums.Core.Opravneni.Nastaveni_Misto_Bez_Slev) Then Exit Sub
                     Dim newID As Integer
                     Dim i As Integer
-                    newID = Ixleza.Core.NETCore.PriceLevels.UI.List(-1)
+                    newID = Core.NETCore.PriceLevels.UI.List(-1)
                     ' A result below 1 means nothing was picked.
                     If newID < 1 Then Exit Sub
                     For i = 0 To Grd.Selected.Rows.Count - 1
-                        Ixleza.Core.NETCore.Partneri.Partner.CenovaHladina(Grd.Selected.Rows(i).Cells("ID").Value) = newID
+                        Core.NETCore.Partneri.Partner.CenovaHladina(Grd.Selected.Rows(i).Cells("ID").Value) = newID
                     Next
                     Ixleza.Controls.UI.MsgboxTranslated("Hotovo", MsgBoxStyle.Information, Nothing, "")
                     Nacist()
@@ -746,7 +746,7 @@ Public Class ctlPartneri
                         ' grid shows the same as NULL.
                         SkupinaObjednavek = frm.cboSkupinaObjednavek.Text
                         For i = 0 To Grd.Selected.Rows.Count - 1
-                            Ixleza.Core.NETCore.Partneri.Partner.SkupinaObjednavek(Grd.Selected.Rows(i).Cells("ID").Value) = SkupinaObjednavek
+                            Core.NETCore.Partneri.Partner.SkupinaObjednavek(Grd.Selected.Rows(i).Cells("ID").Value) = SkupinaObjednavek
                         Next
                         Ixleza.Controls.UI.MsgboxTranslated("Hotovo", MsgBoxStyle.Information, Nothing, "")
                         Nacist()
@@ -797,7 +797,7 @@ Public Class ctlPartneri
                     End If
 
                     If Grd.Selected.Rows(0).Cells("ID").Value <> -1 Then
-                        Ixleza.Core.NETCore.Partneri.UI.ShowUI_TurnoverTrend(Grd.Selected.Rows(0).Cells("ID").Value)
+                        Core.NETCore.Partneri.UI.ShowUI_TurnoverTrend(Grd.Selected.Rows(0).Cells("ID").Value)
                     End If
 
                 Case "ZavazkyPohledavky"
@@ -868,10 +868,10 @@ Public Class ctlPartneri
             If count Mod 100 = 0 Then
                 Core.NETCore.UserInterface.MainForm.GetNew().RaiseProgress(Pocet, count, TSaver.TranslateObject("Aktualizace emailů"))
             End If
-            Ixleza.Core.NETCore.Partneri.Email.UpdatePartnerEmailContacts(Val(Data("ID") & ""))
+            Core.NETCore.Partneri.Email.UpdatePartnerEmailContacts(Val(Data("ID") & ""))
             count += 1
         End While
-        Ixleza.Core.NETCore.Database.Close(Data, SQlCommand)
+        Core.NETCore.Database.Close(Data, SQlCommand)
         ' Closes the progress display after the reader has been closed.
         Core.NETCore.UserInterface.MainForm.GetNew().RaiseProgress()
     End Sub

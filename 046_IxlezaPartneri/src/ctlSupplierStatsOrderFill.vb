@@ -10,7 +10,7 @@ Public Class ctlSupplierStatsOrderFill
     Private WithEvents BG As New BackgroundWorker
 
 #Region "Public glob objects"
-    Public Property IsInitialized As Boolean = False
+    Public Property IsInitialized As Boolean = False Implements IExternalInitializableControl.IsInitialized
     Private iIDDodavatel As Integer = -1
 #End Region
 
@@ -22,7 +22,7 @@ Public Class ctlSupplierStatsOrderFill
 
     End Sub
 
-    Public Sub Nacist(IDDodavatel As Integer) Implements IExternalInitializableControl.Init
+    Public Sub Nacist(IDDodavatel As Integer)
         iIDDodavatel = IDDodavatel
         Nacist()
         ' Set once the load has started, not when it finishes.

@@ -12,7 +12,7 @@ Public Class ctlSupplierStatsPriceTrend
     ''' Entry point for the hosting record. It stores the supplier ID; with LoadData False, loading
     ''' waits for a later call.
     ''' </summary>
-    Public Sub Nacist(ID As Integer, LoadData As Boolean) Implements NETCore.UserInterface.IExternalInitializableControl.Nacist
+    Public Sub Nacist(ID As Integer, LoadData As Boolean)
         iID = ID
         If LoadData Then Nacist()
     End Sub

@@ -2,7 +2,7 @@ Imports Ixleza.Controls
 Imports System.Data.SqlClient
 Imports Infragistics.Win.UltraWinGrid
 Imports System.ComponentModel
-Imports Ixleza.Core.Shared.Types
+Imports Core.Shared.Types
 Imports Infragistics.Win
 Imports Ixleza.Contacts.SharedFinance.Types
 Public Class frmAddBonusProfile

@@ -1,6 +1,6 @@
 Imports System.IO
 Imports Core.NETCore
-Imports Ixleza.Core
+Imports Core
 
 Public Class frmPriceListEPImport
 

@@ -1286,6 +1286,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Inherits DataGridView
 
         Public Event InitializeLayout As EventHandler(Of InitializeLayoutEventArgs)
+        ''' <summary>Rows are not grouped here, so no group-by row is initialized.</summary>
+        Public Event InitializeGroupByRow As EventHandler(Of InitializeGroupByRowEventArgs)
         Public Event InitializeRow As EventHandler(Of InitializeRowEventArgs)
         Public Event AfterRowActivate As EventHandler
         Public Event BeforeRowActivate As EventHandler(Of RowEventArgs)

@@ -418,6 +418,22 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows Event AfterSelect As EventHandler(Of SelectEventArgs)
         Public Shadows Event BeforeExpand As EventHandler(Of CancelableNodeEventArgs)
         Public Shadows Event AfterLabelEdit As EventHandler(Of NodeEventArgs)
+        Public Shadows Event AfterCheck As EventHandler(Of NodeEventArgs)
+        Public Shadows Event AfterExpand As EventHandler(Of NodeEventArgs)
+        ''' <summary>Cell events of trees with column sets: node cells are not edited in place here.</summary>
+        Public Event AfterNodeUpdate As EventHandler(Of NodeEventArgs)
+        Public Event BeforeCellEnterEditMode As EventHandler(Of BeforeCellEnterEditModeEventArgs)
+        Public Event BeforeCellExitEditMode As EventHandler(Of BeforeCellExitEditModeEventArgs)
+        Public Event AfterCellExitEditMode As EventHandler(Of AfterCellExitEditModeEventArgs)
+        Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
+        Protected Overrides Sub OnAfterCheck(e As TreeViewEventArgs)
+            MyBase.OnAfterCheck(e)
+            RaiseEvent AfterCheck(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
+        End Sub
+        Protected Overrides Sub OnAfterExpand(e As TreeViewEventArgs)
+            MyBase.OnAfterExpand(e)
+            RaiseEvent AfterExpand(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
+        End Sub
         ''' <summary>The selected node, or none.</summary>
         Public ReadOnly Property SelectedNodes As List(Of UltraTreeNode)
             Get
@@ -773,6 +789,11 @@ Namespace Infragistics.Win.UltraWinListView
         Public Event ItemDoubleClick As EventHandler(Of ItemDoubleClickEventArgs)
         Public Event ItemActivated As EventHandler(Of ItemActivatedEventArgs)
         Public Event ItemCheckStateChanging As EventHandler(Of ItemCheckStateChangingEventArgs)
+        Public Event ItemCheckStateChanged As EventHandler(Of ItemCheckStateChangedEventArgs)
+        Protected Overrides Sub OnItemChecked(e As ItemCheckedEventArgs)
+            MyBase.OnItemChecked(e)
+            RaiseEvent ItemCheckStateChanged(Me, New ItemCheckStateChangedEventArgs(TryCast(e.Item, UltraListViewItem)))
+        End Sub
         Public Sub New()
             Items = New ItemsCollection(MyBase.Items)
             SelectedItems = New SelectedItemsCollection(MyBase.SelectedItems)

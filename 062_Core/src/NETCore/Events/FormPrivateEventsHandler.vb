@@ -10,6 +10,8 @@ Public Class FormPrivateEventsHandler
 
     Public Event GlobalEventHandled(ByVal IDEvent As Enums.Events, ByVal ReceiveType As Enums.EventReceiveType)
     Public Event PrivateEventHandled(ByVal IDEvent As Enums.EventsPrivate, ByVal EventText As String)
+    ''' <summary>Seznam s danym ListHandle ma znovu nacist data (UI.UIPrivate.AddEventListChange).</summary>
+    Public Event PrivateAddEventListChange(ByVal ListHandle As String)
 
     Public Property EventsEnabled As Boolean
 
@@ -21,6 +23,7 @@ Public Class FormPrivateEventsHandler
         iContext = System.Threading.SynchronizationContext.Current
         AddHandler UI.UIPublic.PublicEventRaised, AddressOf OnPublic
         AddHandler UI.UIPrivate.PrivateEventRaised, AddressOf OnPrivate
+        AddHandler UI.UIPrivate.ListChangeRaised, AddressOf OnListChange
         AddHandler UI.GlobalEventHandled, AddressOf OnWatched
     End Sub
 
@@ -30,6 +33,10 @@ Public Class FormPrivateEventsHandler
 
     Private Sub OnPrivate(ByVal IDEvent As Enums.EventsPrivate, ByVal EventText As String)
         If EventsEnabled Then RaiseEvent PrivateEventHandled(IDEvent, EventText)
+    End Sub
+
+    Private Sub OnListChange(ByVal ListHandle As String)
+        If EventsEnabled Then RaiseEvent PrivateAddEventListChange(ListHandle)
     End Sub
 
     Private Sub OnWatched(ByVal IDEvent As Integer)
@@ -46,6 +53,7 @@ Public Class FormPrivateEventsHandler
         EventsEnabled = False
         RemoveHandler UI.UIPublic.PublicEventRaised, AddressOf OnPublic
         RemoveHandler UI.UIPrivate.PrivateEventRaised, AddressOf OnPrivate
+        RemoveHandler UI.UIPrivate.ListChangeRaised, AddressOf OnListChange
         RemoveHandler UI.GlobalEventHandled, AddressOf OnWatched
     End Sub
 End Class

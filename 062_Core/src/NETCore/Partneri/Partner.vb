@@ -64,7 +64,7 @@ Public Class Partner
             cm.ExecuteNonQuery()
             Return DeleteResponse.OK
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
             Return DeleteResponse.DeleteError
         Finally
             Database.Close(cm)

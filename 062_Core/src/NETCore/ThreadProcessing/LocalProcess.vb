@@ -28,6 +28,10 @@ Public Class LocalProcess
     Public Event JustDoWorkCompleted(ByVal Result As Object, ByVal Canceled As Boolean)
     Public Event AsyncOperationBegin()
     Public Event AsyncOperationEnd()
+    ''' <summary>Vysledek prikazu Command (SQL) u procesu s ResultType DataSet.</summary>
+    Public Event DataSetLoaded(ByVal ds As DataSet)
+    ''' <summary>Proces se spustil nebo skoncil (IsWorking).</summary>
+    Public Event ProcessStateChanged(ByVal p As LocalProcess)
 
     Private WithEvents bw As New BackgroundWorker With {.WorkerReportsProgress = True, .WorkerSupportsCancellation = True}
 
@@ -60,8 +64,16 @@ Public Class LocalProcess
     End Property
 
     Public Sub Start()
+        Start(Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Spusti proces; Argument dostane DoWork v e.Argument.
+    ''' </summary>
+    Public Sub Start(ByVal Argument As Object)
         RaiseEvent AsyncOperationBegin()
-        bw.RunWorkerAsync()
+        bw.RunWorkerAsync(Argument)
+        RaiseEvent ProcessStateChanged(Me)
     End Sub
 
     ''' <summary>
@@ -76,6 +88,18 @@ Public Class LocalProcess
     End Sub
 
     Private Sub bw_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles bw.DoWork
+        If (ResultType And ResultTypes.DataSet) = ResultTypes.DataSet AndAlso ResultType <> ResultTypes.Any AndAlso Trim(Command & "").Length > 0 Then
+            ' Prikaz bezi na vlastnim spojeni (Database.Connection otevira nove).
+            Dim ds As New DataSet
+            Using cm As New SqlClient.SqlCommand(Command, Database.Connection)
+                If Timeout > 0 Then cm.CommandTimeout = Math.Max(1, Timeout \ 1000)
+                Using da As New SqlClient.SqlDataAdapter(cm)
+                    da.Fill(ds)
+                End Using
+                Database.Close(cm)
+            End Using
+            e.Result = ds
+        End If
         RaiseEvent DoWork(Me, e)
         If bw.CancellationPending Then e.Cancel = True
     End Sub
@@ -92,8 +116,10 @@ Public Class LocalProcess
             RaiseEvent JustDoWorkCompleted(Nothing, True)
         Else
             RaiseEvent JustDoWorkCompleted(e.Result, False)
+            If TypeOf e.Result Is DataSet Then RaiseEvent DataSetLoaded(CType(e.Result, DataSet))
         End If
         RaiseEvent AsyncOperationEnd()
+        RaiseEvent ProcessStateChanged(Me)
     End Sub
 
 End Class

@@ -1,0 +1,21 @@
+Namespace NETCore.WorldRegions
+    ''' <summary>
+    ''' Staty (ciselnik 5 v a_Ciselnik: Val_1 nazev, Val_2 kod ISO): Core.Shared.Country a hledani
+    ''' statu podle kodu ISO.
+    ''' </summary>
+    Public Class Country
+        Inherits Global.Core.Shared.Country
+
+        ''' <summary>
+        ''' ID statu s kodem ISO (napr. "CZ"), nebo -1.
+        ''' </summary>
+        Public Shared Function CountryID(ByVal ISO2 As String) As Integer
+            Dim cmd As New SqlClient.SqlCommand("SELECT ID FROM a_Ciselnik with (nolock) WHERE CiselnikID=5 AND Val_2=@ISO", Database.Connection)
+            cmd.Parameters.AddWithValue("@ISO", Trim(ISO2 & "").ToUpper)
+            Dim o As Object = cmd.ExecuteScalar()
+            Database.Close(cmd)
+            If o Is Nothing OrElse IsDBNull(o) Then Return -1
+            Return CInt(o)
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,28 @@
+Namespace Setting.ActiveXControls
+''' <summary>
+''' Polozky, ktere se partnerovi (i_ID_Kontakt) automaticky pridavaji do dokladu
+''' (SYSTEM_Kontakty_AutomatickePolozky): Nacist je ukaze.
+''' </summary>
+Public Class sctlAutomatickePolozky
+    Inherits System.Windows.Forms.UserControl
+
+    Public i_ID_Kontakt As Integer = -1
+    Private Grd As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
+
+    Public Sub New()
+        MyBase.New()
+        Me.Controls.Add(Grd)
+    End Sub
+
+    Public Sub Nacist()
+        Dim cm As New SqlCommand("SELECT ID, ID_Produkt, Mnozstvi, Popis FROM SYSTEM_Kontakty_AutomatickePolozky WHERE ID_Kontakt=@ID", NETCore.Database.Connection)
+        cm.Parameters.AddWithValue("@ID", i_ID_Kontakt)
+        Dim dt As New DataTable
+        Using da As New SqlDataAdapter(cm)
+            da.Fill(dt)
+        End Using
+        Grd.DataSource = dt
+    End Sub
+
+End Class
+End Namespace
