@@ -23,10 +23,6 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Enum NumericType
         [Integer] = 0 : [Double] : [Decimal]
     End Enum
-    Public Enum ButtonDisplayStyle
-        Always = 0 : OnMouseEnter : OnMouseHover : OnFocus : OnMouseEnterOrFocus : Never
-    End Enum
-
     Public Class EditorButton
         Public Sub New()
         End Sub

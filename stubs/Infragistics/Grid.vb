@@ -271,6 +271,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property BandLabelAppearance As New Appearance
         Public Property PromptAppearance As New Appearance
         Public Property BorderStyle As UIElementBorderStyle
+        Public Property ButtonBorderStyle As UIElementBorderStyle
+        Public Property Style As GroupByBoxStyle
     End Class
 
     ''' <summary>Layout of the grid: its bands and the settings for all of them.</summary>
@@ -282,7 +284,9 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property Scrollbars As Scrollbars
         Public Property SplitterBarVerticalAppearance As New Appearance
         Public Property UseFixedHeaders As Boolean
-        Friend ReadOnly Grid As UltraGrid
+        Public ReadOnly Grid As UltraGrid
+        ''' <summary>Column scroll regions of the designer; the grid scrolls as one region.</summary>
+        Public ReadOnly Property ColScrollRegions As New List(Of ColScrollRegion)
         Friend Sub New(grid As UltraGrid)
             Me.Grid = grid
             Bands = New BandsCollection(Me)
@@ -403,8 +407,11 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property Key As String
         Public Property Index As Integer
         Public ReadOnly Property ParentIndex As Integer
-        Friend Layout As UltraGridLayout
+        Public Layout As UltraGridLayout
         Friend Bound As Boolean
+        ''' <summary>Column groups (group headers over columns): kept with their columns, shown as plain columns.</summary>
+        Public ReadOnly Property Groups As New GroupsCollection
+        Public Property GroupHeaderLines As Integer = 1
         Public ReadOnly Property Columns As ColumnsCollection
         Public ReadOnly Property Override As New UltraGridOverride
         Public Property UseRowLayout As Boolean
@@ -435,6 +442,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Private ReadOnly _band As UltraGridBand
         Friend Sub New(band As UltraGridBand)
             _band = band
+        End Sub
+        ''' <summary>Sorts the bound rows again by the sort columns.</summary>
+        Public Sub RefreshSort(ByVal RegroupRows As Boolean)
+            ApplySort()
         End Sub
         Public Overloads Function Add(key As String, descending As Boolean, groupBy As Boolean) As UltraGridColumn
             If Not _band.Columns.Exists(key) Then _band.Columns.Add(New UltraGridColumn(key))
@@ -542,6 +553,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property PreferredCellSize As Size
         Public Property PreferredLabelSize As Size
         Public Property LabelPosition As Integer
+        Public Property MinimumCellSize As Size
+        Public Property MinimumLabelSize As Size
+        Public Property AllowCellSizing As RowLayoutSizing
+        Public Property AllowLabelSizing As RowLayoutSizing
     End Class
 
     ''' <summary>A column of a band; its settings go onto the DataGridView column that shows it.</summary>
@@ -598,6 +613,9 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property MaskInput As String
         Public Property AutoSizeMode As ColumnAutoSizeMode
         Public Property SortIndicator As SortIndicator
+        ''' <summary>The editor control the designer hands the column; cells keep the grid's own editing.</summary>
+        Public Property EditorComponent As Object
+        Public Property Group As UltraGridGroup
         Public Property NullText As String = ""
         Public Property CellMultiLine As DefaultableBoolean
         Public Property CellButtonAppearance As New Appearance
@@ -695,6 +713,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub New(row As UltraGridRow, column As UltraGridColumn)
             Row_ = row : Column_ = column
         End Sub
+        Public Property ButtonAppearance As New Appearance
         Private ReadOnly Property Shown As DataGridViewCell
             Get
                 If Column_.Shown Is Nothing OrElse Column_.Shown.DataGridView Is Nothing Then Return Nothing
@@ -885,6 +904,17 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Not Shown.IsNewRow
             End Get
         End Property
+        ''' <summary>Rows here belong to one band with no parent rows.</summary>
+        Public ReadOnly Property HasParent As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+        Public Sub ExpandAncestors()
+        End Sub
+        ''' <summary>The bound view keeps its sort, so the row already stands at its sorted place.</summary>
+        Public Sub RefreshSortPosition()
+        End Sub
         Public ReadOnly Property IsGroupByRow As Boolean
             Get
                 Return False

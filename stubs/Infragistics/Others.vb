@@ -156,6 +156,25 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property ItemHeight As Integer
         Public Property Sort As Integer
     End Class
+    ''' <summary>Node settings the designer builds and assigns to the tree's Override.</summary>
+    Public Class Override
+        Inherits NodeOverride
+        Public Property AllowAutoDragExpand As AllowAutoDragExpand
+        Public Property AllowCopy As DefaultableBoolean
+        Public Property AllowCut As DefaultableBoolean
+        Public Property AllowDelete As DefaultableBoolean
+        Public Property AllowPaste As DefaultableBoolean
+        Public Property BorderStyleNode As UIElementBorderStyle
+        Public Property CellClickAction As CellClickAction
+        Public Property HotTrackingNodeAppearance As New Appearance
+        Public Property LabelEdit As DefaultableBoolean
+        Public Property Multiline As DefaultableBoolean
+        Public Property NodeSpacingAfter As Integer
+        Public Property NodeSpacingBefore As Integer
+        Public Property ReserveImageSpace As DefaultableBoolean
+        Public Property SelectionType As SelectType
+        Public Property ShowEditorButtons As ShowEditorButtons
+    End Class
 
     ''' <summary>A node: a TreeNode whose Name is its key.</summary>
     Public Class UltraTreeNode
@@ -183,6 +202,13 @@ Namespace Infragistics.Win.UltraWinTree
         Public ReadOnly Property Override As New NodeOverride
         Public ReadOnly Property LeftImages As New List(Of Object)
         Public ReadOnly Property Cells As New Dictionary(Of String, Object)
+        Public Sub SetCellValue(column As UltraTreeNodeColumn, value As Object)
+            Cells(column.Key) = value
+        End Sub
+        ''' <summary>Repaints the tree that shows the node.</summary>
+        Public Sub Update()
+            If TreeView IsNot Nothing Then TreeView.Invalidate()
+        End Sub
         Public Property DataKey As Object
         Public Property Visible As Boolean = True
         Public Property Enabled As Boolean = True
@@ -342,6 +368,15 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property Visible As Boolean = True
         Public Property DataType As Type
         Public Property Width As Integer
+        Public ReadOnly Property LayoutInfo As New UltraTreeNodeColumnLayoutInfo
+        ''' <summary>Cells are not edited in place here: the editor and edit settings are kept only.</summary>
+        Public Property EditorComponent As Object
+        Public Property AllowCellEdit As AllowCellEdit
+        Public Property ButtonDisplayStyle As ButtonDisplayStyle
+        Public Property CellAppearance As New Appearance
+        Public Property HeaderAppearance As New Appearance
+        Public Property Format As String = ""
+        Public Property AutoSizeMode As ColumnAutoSizeMode
     End Class
     Public Class TreeColumnsCollection
         Inherits KeyedItems(Of UltraTreeNodeColumn)
@@ -376,11 +411,17 @@ Namespace Infragistics.Win.UltraWinTree
     End Class
     Public Class UltraTreeColumnSet
         Public Property Key As String = ""
+        Public Property BorderStyleCell As UIElementBorderStyle
+        Public Property CellAppearance As New Appearance
+        Public Property CellWrapText As DefaultableBoolean
         Public ReadOnly Property Columns As New TreeColumnsCollection
     End Class
     Public Class UltraTreeColumnSettings
         Public Property RootColumnSet As New UltraTreeColumnSet
         Public Property AutoFitColumns As Integer
+        Public Property CellAppearance As New Appearance
+        Public Property CellWrapText As DefaultableBoolean
+        Public Property HeaderStyle As HeaderStyle
     End Class
     Public Class UltraTreeNodeColumnHeaderUIElement
         Inherits UIElement
@@ -464,7 +505,7 @@ Namespace Infragistics.Win.UltraWinTree
             HideSelection = False
         End Sub
         Public Shadows ReadOnly Property Nodes As TreeNodesCollection
-        Public ReadOnly Property Override As New NodeOverride
+        Public Property Override As NodeOverride = New NodeOverride
         Public ReadOnly Property ColumnSettings As New UltraTreeColumnSettings
         Public ReadOnly Property ControlUIElement As New UIElement
         Public Property Appearance As New Appearance
@@ -555,8 +596,11 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property SubItemAppearance As New Appearance
     End Class
     Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
+        Public Property Sorting As Sorting
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
+        Public Property VisibleInTilesView As DefaultableBoolean
+        Public Property VisiblePositionInTilesView As Integer
         Public Sub New()
         End Sub
         Public Sub New(key As String)
@@ -613,6 +657,18 @@ Namespace Infragistics.Win.UltraWinListView
         Inherits ListViewItem
         Public Sub New()
             SubItems = New SubItemsCollection(Me)
+        End Sub
+        ''' <summary>Greyed: the item shows in the disabled colour.</summary>
+        Public Property Enabled As Boolean
+            Get
+                Return ForeColor <> SystemColors.GrayText
+            End Get
+            Set(value As Boolean)
+                ForeColor = If(value, SystemColors.WindowText, SystemColors.GrayText)
+            End Set
+        End Property
+        Public Sub BringIntoView()
+            EnsureVisible()
         End Sub
         Public Shadows ReadOnly Property SubItems As SubItemsCollection
         ''' <summary>The item's check box (Checked of the ListViewItem).</summary>
@@ -730,6 +786,12 @@ Namespace Infragistics.Win.UltraWinListView
     Public Class ItemSelectionChangingEventArgs : Inherits CancelEventArgs
     End Class
     Public Class ItemSelectionChangedEventArgs : Inherits EventArgs
+        Public Sub New()
+        End Sub
+        Public Sub New(selected As SelectedItemsCollection)
+            SelectedItems = selected
+        End Sub
+        Public ReadOnly Property SelectedItems As SelectedItemsCollection
     End Class
     Public Class ItemCheckStateChangingEventArgs : Inherits CancelEventArgs
         Public Sub New(item As UltraListViewItem, newValue As CheckState)
@@ -759,6 +821,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property SelectedAppearance As New Appearance
         Public Property HotTrackingAppearance As New Appearance
         Public Property DefaultImage As Image
+        Public Property AllowEdit As DefaultableBoolean
     End Class
     Public Class ViewSettingsDetails
         Friend Owner As ListView
@@ -778,6 +841,8 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property ColumnHeaderStyle As HeaderStyle
         Public Property ImageSize As Size
         Public Property AutoFitColumns As Integer
+        Public Property ItemSize As Size
+        Public Property SubItemsVisibleByDefault As Boolean = True
     End Class
 
     ''' <summary>List view on a ListView; the main column and the sub-item columns are its columns.</summary>
@@ -869,7 +934,7 @@ Namespace Infragistics.Win.UltraWinListView
         Protected Overrides Sub OnItemSelectionChanged(e As ListViewItemSelectionChangedEventArgs)
             RaiseEvent ItemSelectionChanging(Me, New ItemSelectionChangingEventArgs)
             MyBase.OnItemSelectionChanged(e)
-            RaiseEvent ItemSelectionChanged(Me, New ItemSelectionChangedEventArgs)
+            RaiseEvent ItemSelectionChanged(Me, New ItemSelectionChangedEventArgs(SelectedItems))
         End Sub
         Protected Overrides Sub OnItemCheck(e As ItemCheckEventArgs)
             Dim a As New ItemCheckStateChangingEventArgs(CType(MyBase.Items(e.Index), UltraListViewItem), e.NewValue)

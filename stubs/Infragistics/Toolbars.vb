@@ -352,6 +352,9 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Property ToolAppearance As New Appearance
         Public Property SideStripAppearance As New Appearance
         Public Property SideStripText As String
+        Public Property IsSideStripVisible As DefaultableBoolean
+        Public Property SideStripImagePadding As Integer
+        Public Property SideStripWidth As Integer
     End Class
 
     Public Class ComboBoxTool
@@ -449,6 +452,7 @@ Namespace Infragistics.Win.UltraWinToolbars
             MyBase.New(key)
         End Sub
         Public Property Control As Control
+        Public Property CanSetWidth As Boolean
         ''' <summary>Name of the form's control that the tool shows when Control is not set.</summary>
         Public Property ControlName As String
         Friend Overrides Function MakeItem(inMenu As Boolean) As ToolStripItem

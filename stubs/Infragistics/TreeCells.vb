@@ -3,6 +3,65 @@
 
 Namespace Infragistics.Win.UltraWinTree
 
+    Public Enum AllowCellEdit
+        [Default] = 0 : Disabled : [ReadOnly] : Full
+    End Enum
+    Public Enum ButtonDisplayStyle
+        [Default] = 0 : Always : OnMouseEnter : OnCellActivate : Never
+    End Enum
+    Public Enum ColumnAutoSizeMode
+        [Default] = 0 : None : VisibleNodes : AllNodes : VisibleRows
+    End Enum
+    Public Enum LayoutSizing
+        [Default] = 0 : None : Resizable : Synchronized
+    End Enum
+    Public Enum SelectType
+        [Default] = 0 : None : [Single] : Extended : ExtendedAutoDrag : SingleAutoDrag
+    End Enum
+    Public Enum AllowAutoDragExpand
+        [Default] = 0 : None : ExpandOnDragHover : ExpandOnDragHoverWhenExpansionIndicatorVisible
+    End Enum
+    Public Enum AutoFitColumns
+        [Default] = 0 : None : ResizeAllColumns : ExtendLastColumn
+    End Enum
+    Public Enum CellClickAction
+        [Default] = 0 : ActivateCell : EditCell : SelectNodeOnly : EditCellAndSelectText
+    End Enum
+    Public Enum NodeConnectorStyle
+        [Default] = 0 : None : Dotted : Solid : Dashed : Inset : Raised
+    End Enum
+    Public Enum ShowEditorButtons
+        [Default] = 0 : Always : ActiveAndMouseEnter : MouseEnterElement : Never
+    End Enum
+    Public Enum SortType
+        [Default] = 0 : None : Ascending : Descending
+    End Enum
+    Public Enum UpdateMode
+        [Default] = 0 : OnCellChange : OnCellChangeOrLostFocus : OnUpdate
+    End Enum
+    Public Enum ViewStyle
+        [Default] = 0 : Standard : OutlookExpress : FreeForm : Grid
+    End Enum
+    Public Enum Scrollbar
+        [Default] = 0 : None : Always : Both : Horizontal : Vertical
+    End Enum
+    Public Enum ShowExpansionIndicator
+        [Default] = 0 : Always : CheckOnDisplay : CheckOnExpand : Never : WhenChildrenNotVisible
+    End Enum
+
+    ''' <summary>Where a column sits in the node's row layout; kept, the tree shows no cell layout.</summary>
+    Public Class UltraTreeNodeColumnLayoutInfo
+        Public Property OriginX As Integer
+        Public Property OriginY As Integer
+        Public Property SpanX As Integer
+        Public Property SpanY As Integer
+        Public Property PreferredCellSize As Size
+        Public Property PreferredLabelSize As Size
+        Public Property MinimumCellSize As Size
+        Public Property MinimumLabelSize As Size
+        Public Property AllowCellSizing As LayoutSizing
+    End Class
+
     ''' <summary>One cell of a node in a tree with a column set.</summary>
     Public Class UltraTreeNodeCell
         Public Sub New(node As UltraTreeNode, column As UltraTreeNodeColumn)
@@ -62,6 +121,10 @@ End Namespace
 
 Namespace Infragistics.Win.UltraWinListView
 
+    Public Enum Sorting
+        [Default] = 0 : None : Ascending : Descending
+    End Enum
+
     Public Class ItemCheckStateChangedEventArgs : Inherits EventArgs
         Public Sub New(item As UltraListViewItem)
             Me.Item = item
@@ -78,6 +141,46 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.Row = row
         End Sub
         Public ReadOnly Property Row As UltraGridRow
+    End Class
+
+End Namespace
+
+Namespace Infragistics.Win.UltraWinGrid
+
+    Public Enum GroupByBoxStyle
+        [Default] = 0 : Full : Compact
+    End Enum
+    Public Enum LoadStyle
+        [Default] = 0 : PreloadRows : LoadOnDemand
+    End Enum
+
+    ''' <summary>A column scroll region of the designer (its width).</summary>
+    Public Class ColScrollRegion
+        Public Sub New(width As Integer)
+            Me.Width = width
+        End Sub
+        Public Property Width As Integer
+    End Class
+
+    ''' <summary>A group of columns under one header.</summary>
+    Public Class UltraGridGroup
+        Public Property Key As String = ""
+        Public Property Header As New BandHeader
+        Public Property Hidden As Boolean
+        Public Property Width As Integer
+    End Class
+
+    Public Class GroupsCollection
+        Inherits KeyedItems(Of UltraGridGroup)
+        Public Overloads Function Add(key As String) As UltraGridGroup
+            Return Add(key, key)
+        End Function
+        Public Overloads Function Add(key As String, caption As String) As UltraGridGroup
+            Dim g As New UltraGridGroup With {.Key = key}
+            g.Header.Caption = caption
+            MyBase.Add(g)
+            Return g
+        End Function
     End Class
 
 End Namespace
