@@ -96,6 +96,8 @@ Public Class IFormButton
         Silver = 1
         Blue = 2
         SeaGrass = 3
+        Office2007 = 2
+        Green = 3
     End Enum
 
     Public Enum ButtonState

@@ -877,6 +877,28 @@ Public Class IFormMainBar
         LastCompleteYear = 14
         CurrentMonth = 20
         ThisYear = 21
+        ' Names the parts' designers store: no preset range (0), or the ranges above.
+        None = 0
+        srNone = 0
+        NoDateFilter = 0
+        DontChange = 0
+        DefaultValue = 0
+        Manualni = 0
+        OpenEnd = 0
+        Today = 1
+        ThisDay = 1
+        Day = 1
+        IncludingToday = 1
+        Week = 2
+        OneWeek = 2
+        SevenDays = 2
+        Month = 3
+        NextMonth = 3
+        MonthBeginning = 20
+        CurrenMonth = 20
+        CurrentYear = 21
+        Ytd = 21
+        markYear = 21
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -5,6 +5,7 @@ Public Class NForm
         _none = 0
         _NextTabControl = 1
         _ConfirmDialog = 2
+        Close = 2
     End Enum
 
 #Region "Local Variables"

@@ -26,4 +26,24 @@ Public Enum SearchOptions
     ''' Full-text search: the stored value contains the entered value (the same as Contains)
     ''' </summary>
     Fulltext = Contains
+    ' Names the parts' designers store for their default search mode (StartWith, the first).
+    [Default] = StartWith
+    None = StartWith
+    [Nothing] = StartWith
+    Empty = StartWith
+    Normal = StartWith
+    Classic = StartWith
+    Simple = StartWith
+    Search = StartWith
+    SearchAll = StartWith
+    SearchAtBegin = StartWith
+    SearchName = StartWith
+    Code = StartWith
+    CisloDokladu = StartWith
+    Bez_ohraniceni = StartWith
+    [Or] = StartWith
+    NumericStringRegExp = StartWith
+    EntryByWord = Contains
+    Contained = Contains
+    scoClearBeforeSearch = StartWith
 End Enum

@@ -29,7 +29,7 @@ Public Class frmOrderConfigProfiles
 
             Case "Add"
                 ' The new ID is taken before the dialog opens and is passed in Add mode.
-                Dim frmAdd As New frmOrderProfile(Database.NewID("SYSTEM_Kontakty_Settings_Profiles"), Controls.Enums.OpenModeList.Add)
+                Dim frmAdd As New frmOrderProfile(Database.NewID("SYSTEM_Kontakty_Settings_Profiles"), Ixleza.Controls.Enums.OpenModeList.Add)
                 If frmAdd.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Nacist()
                 End If
@@ -37,7 +37,7 @@ Public Class frmOrderConfigProfiles
                 frmAdd.Dispose()
 
             Case "Edit"
-                Dim Frm As New frmOrderProfile(Grd.SelectedID, Controls.Enums.OpenModeList.Edit)
+                Dim Frm As New frmOrderProfile(Grd.SelectedID, Ixleza.Controls.Enums.OpenModeList.Edit)
                 If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Nacist()
                 End If
@@ -112,7 +112,7 @@ Public Class frmOrderConfigProfiles
 
 
     Private Sub Grd_OnEdit() Handles Grd.OnEdit
-        Dim Frm As New frmOrderProfile(Grd.SelectedID, Controls.Enums.OpenModeList.Edit)
+        Dim Frm As New frmOrderProfile(Grd.SelectedID, Ixleza.Controls.Enums.OpenModeList.Edit)
         If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             Nacist()
         End If

@@ -31,6 +31,8 @@ Namespace Infragistics.UltraChart.Shared.Styles
     End Enum
     Public Enum LineDrawStyle
         Solid = 0 : Dash : Dot : DashDot : DashDotDot
+        [Default] = 0
+        None = 0
     End Enum
     Public Enum PaintElementType
         None = 0 : SolidFill : Gradient : Hatch : Image : CustomBrush
@@ -40,6 +42,8 @@ Namespace Infragistics.UltraChart.Shared.Styles
     End Enum
     Public Enum TooltipStyle
         None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom
+        LabelPlusDataValue
+        Template
     End Enum
     Public Enum ChartType
         LineChart = 0 : ColumnChart : BarChart : AreaChart : PieChart

@@ -5,5 +5,21 @@ Namespace Enums
     Public Enum OpenModeList
         _New = 1
         _Edit = 2
+        ' Names the parts' forms use for the same two modes.
+        Add = 1
+        AddMode = 1
+        [NEW] = 1
+        NewDoc = 1
+        SaveNew = 1
+        EditNew = 1
+        acAdd = 1
+        novy_zaznam = 1
+        Vkladani_dokladu = 1
+        Edit = 2
+        EditMode = 2
+        UPDATE = 2
+        acEdit = 2
+        editovat_zaznam = 2
+        pouzePreferovat = 2
     End Enum
 End Namespace

@@ -4,6 +4,7 @@ Namespace Enums
 ''' </summary>
 Public Enum InterfaceTypes
     Standard = 1
+    WinForms = 1
     Server = 3
     StandardV9 = 102
 End Enum

@@ -34,8 +34,17 @@ End Enum
 Public Enum CustomOrderLimitationOptions
   _NA = -1
   NoLimitation = 0
+  NO_LIMITATION = 0
+  None = 0
   LargerThanMinimum = 1
+  AboveMin = 1
+  AboveMinimum = 1
+  LIMIT_MIN = 1
+  UnderMin = 1
   LargerThanMaximum = 2
+  AboveMax = 2
+  LIMIT_MAX = 2
+  UnderMaximum = 2
 End Enum
 
 Public Enum ExpedicniMoment

@@ -264,7 +264,11 @@ Public Class Partner
     ''' </summary>
     Public Enum CenovyRezimZakaznika As Integer
         Rabat_z_MOC = 0
+        Rabat = 0
         Marze_k_NC = 1
+        Marze = 1
+        ProcentniSlevy = 2
+        Prirazky = 3
     End Enum
     ''' <summary>
     ''' Vyhledá cenový režim zákazníka

@@ -32,12 +32,20 @@ Public Class Partner
         Deleted = 1
         DeleteError = 2
         ErrorOccurred = 2
+        NotDeleted = 2
+        NOT_OK = 2
+        [Error] = 2
+        ErrorSQL = 2
         UndeletableVazby = 3
         Undeletable = 3
+        BindedToOtherTable = 3
+        NOT_Delete = 3
         UnderApprovationLevel = 4
         NoApproved = 4
+        NOT_Approved = 4
         UnderAccessRightLevel = 5
         NoRights = 5
+        NoRight = 5
     End Enum
 
     ''' <summary>
@@ -85,6 +93,710 @@ Public Class Partner
             End Try
         End Get
     End Property
+
+#Region "Nastaveni partnera (sloupce SYSTEM_Kontakty)"
+    ''' <summary>Hodnota sloupce Sloupec partnera ID (Nothing, kdyz partner neni nebo hodnota chybi).</summary>
+    Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
+        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Dim v As Object = cm.ExecuteScalar()
+            If IsDBNull(v) Then Return Nothing
+            Return v
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Zapise hodnotu do sloupce Sloupec partnera ID.</summary>
+    Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
+        Dim cm As New SqlCommand("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Value", If(Value, DBNull.Value))
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    Public Shared Property AutoFinisherAggregateSplitByDeliveryAddress(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "AutoFinisherAggregateSplitByDeliveryAddress") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "AutoFinisherAggregateSplitByDeliveryAddress", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property AutoFinisherAggregateSplitByTransport(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "AutoFinisherAggregateSplitByTransport") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "AutoFinisherAggregateSplitByTransport", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property AutoFinisherCashDocOverloadBehavior(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "AutoFinisherCashDocOverloadBehavior") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "AutoFinisherCashDocOverloadBehavior", Value)
+        End Set
+    End Property
+
+    Public Shared Property AutoFinisherCashInvoiceOverloadBehavior(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "AutoFinisherCashInvoiceOverloadBehavior") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "AutoFinisherCashInvoiceOverloadBehavior", Value)
+        End Set
+    End Property
+
+    Public Shared Property AutoFinisherCorrectionItemsBehavior(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "AutoFinisherCorrectionItemsBehavior") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "AutoFinisherCorrectionItemsBehavior", Value)
+        End Set
+    End Property
+
+    Public Shared Property AutoFinisherCreditOverloadBehavior(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "AutoFinisherCreditOverloadBehavior") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "AutoFinisherCreditOverloadBehavior", Value)
+        End Set
+    End Property
+
+    Public Shared Property BonusPointsProfil(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "BonusPointsProfil") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "BonusPointsProfil", Value)
+        End Set
+    End Property
+
+    Public Shared Property BonusPointsType(ByVal ID As Integer) As BunusPointsTypes
+        Get
+            Return CType(CInt(Val(Hodnota(ID, "BonusPointsType") & "")), BunusPointsTypes)
+        End Get
+        Set(ByVal Value As BunusPointsTypes)
+            Nastavit(ID, "BonusPointsType", CInt(Value))
+        End Set
+    End Property
+
+    Public Shared Property CustomOrderOption(ByVal ID As Integer) As CustomOrderTypes
+        Get
+            Return CType(CInt(Val(Hodnota(ID, "CustomOrderOption") & "")), CustomOrderTypes)
+        End Get
+        Set(ByVal Value As CustomOrderTypes)
+            Nastavit(ID, "CustomOrderOption", CInt(Value))
+        End Set
+    End Property
+
+    Public Shared Property CustomOrderProfileID(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "CustomOrderProfileID") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "CustomOrderProfileID", Value)
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_BasicAllow(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "CustomOrder_BasicAllow") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "CustomOrder_BasicAllow", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_BasicIDAlternativeStock(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "CustomOrder_BasicIDAlternativeStock") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "CustomOrder_BasicIDAlternativeStock", Value)
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_BasicIDTransport(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "CustomOrder_BasicIDTransport") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "CustomOrder_BasicIDTransport", Value)
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_BasicTakeBO(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "CustomOrder_BasicTakeBO") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "CustomOrder_BasicTakeBO", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_IntradayAllow(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "CustomOrder_IntradayAllow") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "CustomOrder_IntradayAllow", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_IntradayIDAlternativeStock(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "CustomOrder_IntradayIDAlternativeStock") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "CustomOrder_IntradayIDAlternativeStock", Value)
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_IntradayIDTransport(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "CustomOrder_IntradayIDTransport") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "CustomOrder_IntradayIDTransport", Value)
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_IntradayTakeBO(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "CustomOrder_IntradayTakeBO") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "CustomOrder_IntradayTakeBO", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_PersonalFastAllow(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "CustomOrder_PersonalFastAllow") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "CustomOrder_PersonalFastAllow", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_PersonalFastIDAlternativeStock(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "CustomOrder_PersonalFastIDAlternativeStock") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "CustomOrder_PersonalFastIDAlternativeStock", Value)
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_PersonalFastTakeBO(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "CustomOrder_PersonalFastTakeBO") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "CustomOrder_PersonalFastTakeBO", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_StockAllow(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "CustomOrder_StockAllow") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "CustomOrder_StockAllow", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_StockIDAlternativeStock(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "CustomOrder_StockIDAlternativeStock") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "CustomOrder_StockIDAlternativeStock", Value)
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_StockIDTransport(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "CustomOrder_StockIDTransport") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "CustomOrder_StockIDTransport", Value)
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_StockTakeBO(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "CustomOrder_StockTakeBO") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "CustomOrder_StockTakeBO", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_StockProducentAllow(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "CustomOrder_StockProducentAllow") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "CustomOrder_StockProducentAllow", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_StockProducentIDAlternativeStock(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "CustomOrder_StockProducentIDAlternativeStock") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "CustomOrder_StockProducentIDAlternativeStock", Value)
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_StockProducentIDTransport(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "CustomOrder_StockProducentIDTransport") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "CustomOrder_StockProducentIDTransport", Value)
+        End Set
+    End Property
+
+    Public Shared Property CustomOrder_StockProducentTakeBO(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "CustomOrder_StockProducentTakeBO") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "CustomOrder_StockProducentTakeBO", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property ExcludeAutoFinisher(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "ExcludeAutoFinisher") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "ExcludeAutoFinisher", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property ExtID(ByVal ID As Integer) As String
+        Get
+            Return Trim(Hodnota(ID, "ExtID") & "")
+        End Get
+        Set(ByVal Value As String)
+            Nastavit(ID, "ExtID", Value)
+        End Set
+    End Property
+
+    Public Shared Property ExtIDUse(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "ExtIDUse") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "ExtIDUse", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property IDVlastnik(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "ID_Vlastnik") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "ID_Vlastnik", Value)
+        End Set
+    End Property
+
+    Public Shared Property JeDodavatel(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "JeDodavatel") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "JeDodavatel", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property Osloveni(ByVal ID As Integer) As String
+        Get
+            Return Trim(Hodnota(ID, "Osloveni") & "")
+        End Get
+        Set(ByVal Value As String)
+            Nastavit(ID, "Osloveni", Value)
+        End Set
+    End Property
+
+    Public Shared Property PaymentTypeCorrection(ByVal ID As Integer) As Payments.Enums.PaymentTypes
+        Get
+            Return CType(CInt(Val(Hodnota(ID, "PaymentTypeCorrection") & "")), Payments.Enums.PaymentTypes)
+        End Get
+        Set(ByVal Value As Payments.Enums.PaymentTypes)
+            Nastavit(ID, "PaymentTypeCorrection", CInt(Value))
+        End Set
+    End Property
+
+    Public Shared Property PlatceDPH(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "PlatceDPH") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "PlatceDPH", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property PredkontaceByPartner(ByVal ID As Integer) As String
+        Get
+            Return Trim(Hodnota(ID, "PredkontaceByPartner") & "")
+        End Get
+        Set(ByVal Value As String)
+            Nastavit(ID, "PredkontaceByPartner", Value)
+        End Set
+    End Property
+
+    Public Shared Property PredkontaceUse(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "PredkontaceUse") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "PredkontaceUse", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property PriceListExportXMLConfig(ByVal ID As Integer) As String
+        Get
+            Return Trim(Hodnota(ID, "PriceListExportXMLConfig") & "")
+        End Get
+        Set(ByVal Value As String)
+            Nastavit(ID, "PriceListExportXMLConfig", Value)
+        End Set
+    End Property
+
+    Public Shared Property Refakturace(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "Refakturace") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "Refakturace", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property RefakturaceProcenta(ByVal ID As Integer) As Double
+        Get
+            Return Val(Hodnota(ID, "RefakturaceProcenta") & "")
+        End Get
+        Set(ByVal Value As Double)
+            Nastavit(ID, "RefakturaceProcenta", Value)
+        End Set
+    End Property
+
+    Public Shared Property RequireDeliveryConfirmation(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "RequireDeliveryConfirmation") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "RequireDeliveryConfirmation", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property SPECConfiguration(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "SPECConfiguration") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "SPECConfiguration", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property SPECDOCLineEnabled(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "SPECDOCLineEnabled") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "SPECDOCLineEnabled", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property SPECDOCLineNumber(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "SPECDOCLineNumber") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "SPECDOCLineNumber", Value)
+        End Set
+    End Property
+
+    Public Shared Property SPECVATBase(ByVal ID As Integer) As Double
+        Get
+            Return Val(Hodnota(ID, "SPECVATBase") & "")
+        End Get
+        Set(ByVal Value As Double)
+            Nastavit(ID, "SPECVATBase", Value)
+        End Set
+    End Property
+
+    Public Shared Property SPECVATEnabled(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "SPECVATEnabled") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "SPECVATEnabled", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property SPECVATReduced(ByVal ID As Integer) As Double
+        Get
+            Return Val(Hodnota(ID, "SPECVATReduced") & "")
+        End Get
+        Set(ByVal Value As Double)
+            Nastavit(ID, "SPECVATReduced", Value)
+        End Set
+    End Property
+
+    Public Shared Property SYNCChargePercent_Merged(ByVal ID As Integer) As Double
+        Get
+            Return Val(Hodnota(ID, "SYNCChargePercent_Merged") & "")
+        End Get
+        Set(ByVal Value As Double)
+            Nastavit(ID, "SYNCChargePercent_Merged", Value)
+        End Set
+    End Property
+
+    Public Shared Property SYNCChargePercent_Separate(ByVal ID As Integer) As Double
+        Get
+            Return Val(Hodnota(ID, "SYNCChargePercent_Separate") & "")
+        End Get
+        Set(ByVal Value As Double)
+            Nastavit(ID, "SYNCChargePercent_Separate", Value)
+        End Set
+    End Property
+
+    Public Shared Property SYNCEnabled(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "SYNCEnabled") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "SYNCEnabled", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property SYNCLogin(ByVal ID As Integer) As String
+        Get
+            Return Trim(Hodnota(ID, "SYNCLogin") & "")
+        End Get
+        Set(ByVal Value As String)
+            Nastavit(ID, "SYNCLogin", Value)
+        End Set
+    End Property
+
+    Public Shared Property SYNCPwd(ByVal ID As Integer) As String
+        Get
+            Return Trim(Hodnota(ID, "SYNCPwd") & "")
+        End Get
+        Set(ByVal Value As String)
+            Nastavit(ID, "SYNCPwd", Value)
+        End Set
+    End Property
+
+    Public Shared Property SkupinaObjednavek(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "SkupinaObjednavek") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "SkupinaObjednavek", Value)
+        End Set
+    End Property
+
+    Public Shared Property VariableSymbol(ByVal ID As Integer) As String
+        Get
+            Return Trim(Hodnota(ID, "VariableSymbol") & "")
+        End Get
+        Set(ByVal Value As String)
+            Nastavit(ID, "VariableSymbol", Value)
+        End Set
+    End Property
+
+#End Region
+
+#Region "Dalsi udaje partnera"
+    ''' <summary>Zpusob pridelovani bonusovych bodu (SYSTEM_Kontakty.BonusPointsType).</summary>
+    Public Enum BunusPointsTypes
+        Off = 0
+        ppNONE = 0
+        StandardSetting = 1
+        ppSYSTEM = 1
+        Profil = 2
+        ppPROFILE = 2
+    End Enum
+
+    ''' <summary>Rezim objednavek partnera (SYSTEM_Kontakty.CustomOrderOption).</summary>
+    Public Enum CustomOrderTypes
+        Standard = 0
+        Individual = 1
+        Profile = 2
+    End Enum
+
+    ''' <summary>Skupiny tiskopisu, pro ktere ma partner vychozi sestavu (sloupce DefaultReport_*).</summary>
+    Public Enum DefaultReportGroup
+        Faktury = 1
+        Paragony = 2
+        Dobropisy = 3
+        Vydejky = 4
+        OrdersToSupplier = 5
+    End Enum
+
+    Public Shared Property DefaultPrintReportForGroup(ByVal ID As Integer, ByVal Group As DefaultReportGroup) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "DefaultReport_" & Group.ToString) & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "DefaultReport_" & Group.ToString, Value)
+        End Set
+    End Property
+
+    ''' <summary>Nastaveni exportu ceniku do XML (tentyz sloupec jako PriceListExportXMLConfig).</summary>
+    Public Shared ReadOnly Property PriceListXMLExportXMLConfig(ByVal ID As Integer) As String
+        Get
+            Return PriceListExportXMLConfig(ID)
+        End Get
+    End Property
+
+    ''' <summary>Stupen provereni karty (ID_Provereni); uzivatel s nizsim ji nesmi otevrit.</summary>
+    Public Shared Function Approving(ByVal ID As Integer) As Integer
+        Return CInt(Val(Hodnota(ID, "ID_Provereni") & ""))
+    End Function
+
+    Public Shared Function get_Approving(ByVal ID As Integer) As Integer
+        Return Approving(ID)
+    End Function
+
+    ''' <summary>True, kdyz ma partner platne (nesmazane) vystrahy (SYSTEM_Kontakty_Vystrahy).</summary>
+    Public Shared Function get_MaVystrahy(ByVal ID As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT count(*) FROM SYSTEM_Kontakty_Vystrahy WHERE ID_Kontakt=@ID AND isnull(Deleted,0)=0", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return CInt(cm.ExecuteScalar) > 0
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>True, kdyz ma sidlo provozovny (SYSTEM_Kontakty s ID_Centraly sidla a Je_Provozovna=1).</summary>
+    Public Shared Function MaProvozovny(ByVal ID As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT count(*) FROM SYSTEM_Kontakty WHERE ID_Centraly=@ID AND isnull(Je_Provozovna,0)=1", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return CInt(cm.ExecuteScalar) > 0
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Materska karta subdealera (ID_Materska); -1, kdyz neni.</summary>
+    Public Shared ReadOnly Property IDMaterska(ByVal ID As Integer) As Integer
+        Get
+            Dim v As Object = Hodnota(ID, "ID_Materska")
+            If v Is Nothing Then Return -1
+            Return CInt(Val(v & ""))
+        End Get
+    End Property
+
+    ''' <summary>Stat partnera (sloupec Stat), jako IDStat.</summary>
+    Public Shared ReadOnly Property IDCountry(ByVal ID As Integer) As Integer
+        Get
+            Return IDStat(ID)
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property Country(ByVal ID As Integer) As InterfaceDefinition.RALMETECCurrency.CountryInfo
+        Get
+            Return Core.Shared.Country.Country(IDStat(ID))
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property Currency(ByVal ID As Integer) As Core.Shared.WorldRegions.Currency.CurrencyInfo
+        Get
+            Return Core.Shared.WorldRegions.Currency.Currency(IDCurrency(ID))
+        End Get
+    End Property
+
+    ''' <summary>Oblast partnera: tuzemsko, je-li jeho stat statem firmy (SettingForMenaKurz), jinak ostatni.</summary>
+    Public Shared ReadOnly Property Region(ByVal ID As Integer) As InterfaceDefinition.RALMETECCurrency.RegionInfo
+        Get
+            Dim r As InterfaceDefinition.RALMETECCurrency.RegionInfo
+            r.IDRegion = If(IDStat(ID) = WorldRegions.Country.CountryID("CZ"), InterfaceDefinition.RALMETECCurrency.Regions.Tuzemsko, InterfaceDefinition.RALMETECCurrency.Regions.Other)
+            r.RegionName = r.IDRegion.ToString
+            Return r
+        End Get
+    End Property
+
+    ''' <summary>Prijemce zbozi partnera (ID_Prijemce); -1, kdyz neni nastaven.</summary>
+    Public Shared ReadOnly Property IDPrijemce(ByVal ID As Integer, ByVal ForDate As Date) As Integer
+        Get
+            Dim v As Integer = CInt(Val(Hodnota(ID, "ID_Prijemce") & ""))
+            Return If(v > 0, v, -1)
+        End Get
+    End Property
+
+    ''' <summary>Prida partnerovi kontakt (telefon, e-mail ...) typu IDTyp do SYSTEM_Kontakty_SeznamKontaktu.</summary>
+    Public Shared Sub AddKontakt(ByVal ID As Integer, ByVal Kontakt As String, ByVal IDTyp As Integer)
+        Dim cm As New SqlCommand("INSERT INTO SYSTEM_Kontakty_SeznamKontaktu (ID_Kontakt, ID_Typ, ObsahKontaktu) VALUES (@ID, @Typ, @Kontakt)", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@Typ", IDTyp)
+            cm.Parameters.AddWithValue("@Kontakt", Kontakt)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>Zkopiruje cenove nastaveni (hladina, oblast, rezim, meny) partnera IDZdroj na partnery v seznamu.</summary>
+    Public Shared Sub CopyPriceSetting(ByVal IDZdroj As Integer, ByVal Partneri As Collection)
+        For Each IDCil As Object In Partneri
+            Dim cm As New SqlCommand("UPDATE C SET ID_CenovaHladina=Z.ID_CenovaHladina, ID_CenovaOblast=Z.ID_CenovaOblast, Price_CustomerMode=Z.Price_CustomerMode, ID_Mena=Z.ID_Mena, ID_MenaCenik=Z.ID_MenaCenik FROM SYSTEM_Kontakty C, SYSTEM_Kontakty Z WHERE C.ID=@Cil AND Z.ID=@Zdroj", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Cil", CInt(IDCil))
+                cm.Parameters.AddWithValue("@Zdroj", IDZdroj)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Slouci partnera IDOld do IDNew: doklady, objednavky, produkty a provozovny prevede na IDNew
+    ''' a kartu IDOld odstrani. True, kdyz se to povedlo.
+    ''' </summary>
+    Public Shared Function SloucitPartnery(ByVal IDOld As Integer, ByVal IDNew As Integer) As Boolean
+        Dim cm As New SqlCommand("UPDATE DOKLADY SET ID_Kontakt=@New WHERE ID_Kontakt=@Old; " &
+                                 "UPDATE DOKLADY_Prijemky SET ID_Dodavatel=@New WHERE ID_Dodavatel=@Old; " &
+                                 "UPDATE OBJEDNAVKY SET ID_Kontakt=@New WHERE ID_Kontakt=@Old; " &
+                                 "UPDATE SKLAD_Produkty SET ID_Dodavatel=@New WHERE ID_Dodavatel=@Old; " &
+                                 "UPDATE SYSTEM_Kontakty SET ID_Centraly=@New WHERE ID_Centraly=@Old AND ID<>@Old; " &
+                                 "DELETE FROM SYSTEM_Kontakty WHERE ID=@Old", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Old", IDOld)
+            cm.Parameters.AddWithValue("@New", IDNew)
+            cm.ExecuteNonQuery()
+            Return True
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Return False
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+#End Region
 
 End Class
 End Namespace
