@@ -14,4 +14,8 @@ Public Class NoMainForm
     End Sub
     Public Sub SetCursor(c As Cursor) Implements Core.NETCore.UserInterface.IMainForm.SetCursor
     End Sub
+    ''' <summary>The form opens on its own, as outside the main window.</summary>
+    Public Sub AddForm(Form As Form) Implements Core.NETCore.UserInterface.IMainForm.AddForm
+        Form.Show()
+    End Sub
 End Class

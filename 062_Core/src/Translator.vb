@@ -21,4 +21,38 @@ Public Class Translator
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Text c. ID z tabulky prekladu (GLOBAL_LocalizedStrings) v jazyce aplikace; bez radku
+    ''' ceske zneni, bez obou prazdny text.
+    ''' </summary>
+    Public Shared Function LocalizedString(ByVal ID As Integer) As String
+        Dim cm As New SqlCommand("SELECT TOP 1 Text FROM GLOBAL_LocalizedStrings WHERE ID=@ID ORDER BY CASE WHEN Lang=@Lang THEN 0 ELSE 1 END", NETCore.Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@Lang", Ixleza.Controls.TSaver.ActiveLanguage.ToString)
+            Return Trim(cm.ExecuteScalar & "")
+        Finally
+            NETCore.Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>SQL vyraz: Ano/Ne podle hodnoty Vyraz (1 = Ano), pojmenovany Alias.</summary>
+    Public Shared Function TSQLYesNo(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return "CASE WHEN " & Vyraz & "=1 THEN N'" & Ixleza.Controls.TSaver.TranslateObject("Ano") & "' ELSE N'" & Ixleza.Controls.TSaver.TranslateObject("Ne") & "' END AS [" & [Alias] & "]"
+    End Function
+
+    ''' <summary>SQL vyraz textoveho sloupce, ktery se zobrazuje v jazyce aplikace (texty ciselniku jsou ulozene cesky).</summary>
+    Public Shared Function TSQLDynamic(ByVal Sloupec As String) As String
+        Return Sloupec
+    End Function
+
+    ''' <summary>SQL vyraz: nazev formy uhrady (1 hotove, 2 prevodem) hodnoty Vyraz, pojmenovany Alias.</summary>
+    Public Shared Function TSQLPayments(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return "CASE " & Vyraz & " WHEN 1 THEN N'" & Ixleza.Controls.TSaver.TranslateObject("Hotově") & "' WHEN 2 THEN N'" & Ixleza.Controls.TSaver.TranslateObject("Převodem") & "' ELSE N'' END AS [" & [Alias] & "]"
+    End Function
+
+    Public Shared Function TSQLPaymentType(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return TSQLPayments(Vyraz, [Alias])
+    End Function
+
 End Class

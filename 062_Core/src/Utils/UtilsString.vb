@@ -16,5 +16,31 @@ Public Class UtilsString
         Return sb.ToString
     End Function
 
+    ''' <summary>Text bez mezer a pomlcek (napr. cislo uctu "123 456-789" -> "123456789").</summary>
+    Public Shared Function Normalize(ByVal Text As String) As String
+        Return (If(Text, "")).Replace(" ", "").Replace("-", "").Trim
+    End Function
+
+    ''' <summary>True, kdyz je text platna e-mailova adresa (jedna nebo vice oddelenych strednikem).</summary>
+    Public Shared Function ValidateEmail(ByVal Text As String) As Boolean
+        Dim adresy = (If(Text, "")).Split(";"c).Select(Function(a) a.Trim).Where(Function(a) a.Length > 0).ToList
+        If adresy.Count = 0 Then Return False
+        Return adresy.All(Function(a) System.Text.RegularExpressions.Regex.IsMatch(a, "^[^@\s]+@[^@\s]+\.[^@\s]+$"))
+    End Function
+
+    ''' <summary>Nahodne heslo z pismen a cislic dane delky.</summary>
+    Public Shared Function GeneratePassword(ByVal Length As Integer) As String
+        Const Znaky As String = "abcdefghijkmnpqrstuvwxyzABCDEFGHJKLMNPQRSTUVWXYZ23456789"
+        Dim sb As New System.Text.StringBuilder
+        Using rng As New System.Security.Cryptography.RNGCryptoServiceProvider
+            Dim b(0) As Byte
+            While sb.Length < Length
+                rng.GetBytes(b)
+                sb.Append(Znaky(b(0) Mod Znaky.Length))
+            End While
+        End Using
+        Return sb.ToString
+    End Function
+
 End Class
 End Namespace

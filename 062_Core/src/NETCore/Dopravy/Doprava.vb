@@ -41,5 +41,25 @@ Public Class Doprava
             End Try
         End Get
     End Property
+    ''' <summary>
+    ''' Naplni Cbo dopravnimi sluzbami (DOPRAVA_CIS_SkupinyDoprav, bez zakazanych, dle nazvu) a vybere
+    ''' IDSelected; s PrazdnaPolozka je prvni polozka -1 s textem TextPrazdne.
+    ''' </summary>
+    Public Shared Sub ListOfDopravniSluzby(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, Optional ByVal IDSelected As Integer = -1, Optional ByVal PrazdnaPolozka As Boolean = True, Optional ByVal VcetneZakazanych As Boolean = False, Optional ByVal Serazeni As Boolean = True, Optional ByVal FormaUhrady As Payments.Enums.PaymentTypes = Payments.Enums.PaymentTypes.All, Optional ByVal TextPrazdne As String = "", Optional ByVal JenVybrana As Boolean = False)
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(-1, TextPrazdne)
+        Dim cm As New SqlCommand("SELECT ID, NazevDopravy FROM DOPRAVA_CIS_SkupinyDoprav" & If(VcetneZakazanych, "", " WHERE isnull(zakazat,0)=0") & If(Serazeni, " ORDER BY NazevDopravy", ""), Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            rd = cm.ExecuteReader
+            While rd.Read
+                If Not JenVybrana OrElse CInt(rd("ID")) = IDSelected Then Cbo.Items.Add(CInt(rd("ID")), Trim(rd("NazevDopravy") & ""))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Cbo.Value = IDSelected
+    End Sub
+
 End Class
 End Namespace

@@ -5,6 +5,16 @@ Namespace NETCore.Exporting
 ''' </summary>
 Public Class DataExporter
 
+    ''' <summary>Format souboru exportu (nastaveni e-mailu s doklady).</summary>
+    Public Enum ExportType
+        Excel2003 = 1
+        Excel2007 = 2
+        CSV_delimiter_semicolon = 3
+        CSV_delimiter_tab = 4
+        CSV_delimiter_semicolon_with_header_rows = 5
+        CSV_delimiter_semicolon_with_header_rows_withexternalnum = 6
+    End Enum
+
     ''' <summary>
     ''' Zepta se na soubor a zapise do nej mrizku (.xlsx). Zrusena volba nic nezapise.
     ''' </summary>

@@ -23,6 +23,12 @@ Public Class Partner
         End Get
     End Property
 
+    Public Overloads Shared ReadOnly Property IDSidla(ByVal ID As Integer) As Integer
+        Get
+            Return IDSidla(ID, False)
+        End Get
+    End Property
+
     ''' <summary>
     ''' Vysledek Delete. Dvojice jmen (OK/Deleted ...) nesou stejnou hodnotu; volajici pouzivaji obe.
     ''' </summary>

@@ -11,5 +11,7 @@ Public Interface IMainForm
     Sub RaiseProgress(ByVal Max As Integer, ByVal Val As Integer, ByVal Text As String, ByRef Canceled As Boolean, ByVal AllowCancel As Boolean)
     ''' <summary>Nastavi kurzor hlavniho okna (pri nacitani seznamu WaitCursor, pak Default).</summary>
     Sub SetCursor(ByVal c As System.Windows.Forms.Cursor)
+    ''' <summary>Otevre formular uvnitr hlavniho okna.</summary>
+    Sub AddForm(ByVal Form As System.Windows.Forms.Form)
 End Interface
 End Namespace

@@ -94,5 +94,115 @@ Public Class User
     End Sub
 #End Region
 
+#Region "Role"
+    ''' <summary>Oblast aplikace, pro kterou role uzivatele urcuje, ktera data vidi (RoleOption).</summary>
+    Public Enum RoleSectionFilter
+        CRM_KonktaktyJednani = 1
+        Coll_Companies = 2
+        FilterBonusPoints = 3
+        Kontakty = 4
+        Partneri = 5
+        Provozovny = 6
+        ktCRM = 7
+    End Enum
+
+    ''' <summary>
+    ''' Co uzivatel v oblasti vidi (UZIVATELE_Role_Sekce.Moznost). 0 = vse (bez omezeni), tez bez
+    ''' nastaveni; ostatni hodnoty omezuji data podle vlastnika, strediska ci skladu.
+    ''' </summary>
+    Public Enum RoleSectionOption
+        AccessAll = 0
+        AccessToEverything = 0
+        Administrator = 0
+        DataCentrala = 0
+        NeoverovatPrideleneStredisko = 0
+        NeoverovatVlastni = 0
+        OverovatVse = 0
+        VidiVse = 0
+        Vse = 0
+        AccesOwnerOffice = 1
+        AccessDepartment = 2
+        AccessDepartmentAndSubordinated = 3
+        AccessDepartmentOwned = 4
+        AccessDepartmentOwnedAndSubordinated = 5
+        AccessMyStore = 6
+        AccessMyStoreAndSubstores = 7
+        AccessOwnOnly = 8
+        AccessStoreAndSubstoresInStore = 9
+        DataStrediska = 10
+        DataStrediskaSPripojenymi = 11
+        DataVLastnich = 12
+        DenySection = 13
+        IDRegionu = 14
+        IDStredisko = 15
+        IDStrediskoAcPripojena = 16
+        IDStrediskoCentra = 17
+        IDStrediskoCentraAcPripojena = 18
+        Oboreni = 19
+        OverovatVse_PripojenaStrediska = 20
+        OverovatVse_VlastniPripojenaStrediska = 21
+        OverovatVse_VlastniStredisko = 22
+        OwnAndConnectedStore = 23
+        OwnCustomers = 24
+        OwnStore = 25
+        PrihlaseneStredisko_ExtUser = 26
+        PrihlaseneStredisko_VsechnyVidi = 27
+        PSStoreAndConnectedStore = 28
+        PSStoreAndConnectedStore_2 = 29
+        Stredisko_ExtUser = 30
+        Stredisko_VsechnyVidi = 31
+        UzivateleStrediska = 32
+        UzivateleStrediskaSPripojenymi = 33
+    End Enum
+
+    ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>
+    Public Structure RolePriceViewInfo
+        Public HideSupplier As Boolean
+        Public HideBuyPrice As Boolean
+    End Structure
+
+    ''' <summary>Role uzivatele (UZIVATELE.ID_Role); -1, kdyz zadnou nema.</summary>
+    Public Shared Function IDRole(ByVal IDUser As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT ID_Role FROM UZIVATELE WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDUser)
+            Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
+            Return If(v > 0, v, -1)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Moznost role uzivatele pro oblast Sekce; bez role nebo bez nastaveni Vse (0).</summary>
+    Public Shared Function RoleOption(ByVal IDUser As Integer, ByVal Sekce As RoleSectionFilter) As RoleSectionOption
+        Dim cm As New SqlCommand("SELECT S.Moznost FROM UZIVATELE_Role_Sekce S INNER JOIN UZIVATELE U ON U.ID_Role=S.ID_Role WHERE U.ID=@ID AND S.Sekce=@Sekce", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDUser)
+            cm.Parameters.AddWithValue("@Sekce", CInt(Sekce))
+            Return CType(CInt(Val(cm.ExecuteScalar & "")), RoleSectionOption)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Co role uzivatele skryva v cenach; bez role nic.</summary>
+    Public Shared Function RolePriceView(ByVal IDUser As Integer) As RolePriceViewInfo
+        Dim r As New RolePriceViewInfo
+        Dim cm As New SqlCommand("SELECT R.HideSupplier, R.HideBuyPrice FROM UZIVATELE_Role R INNER JOIN UZIVATELE U ON U.ID_Role=R.ID WHERE U.ID=@ID", Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            cm.Parameters.AddWithValue("@ID", IDUser)
+            rd = cm.ExecuteReader
+            If rd.Read Then
+                r.HideSupplier = Val(rd("HideSupplier") & "") <> 0
+                r.HideBuyPrice = Val(rd("HideBuyPrice") & "") <> 0
+            End If
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Return r
+    End Function
+#End Region
+
 End Class
 End Namespace

@@ -9,5 +9,11 @@ Public Enum PravniForma
     Fyzicka_osoba = 1
     Firma = 2
     Pobocka = 3
+    Zamestnanec = 4
+    ' Jmena, jak je pise cast Partneri (046).
+    Vse = -1
+    _None = 0
+    FO = 1
+    PO = 2
 End Enum
 End Namespace

@@ -9,5 +9,11 @@ Public Enum UrovenSkladu
     Podskupina = 2
     Sortiment = 3
     Produkt = 4
+    ' Jmena urovni, jak je pise cast Partneri (046).
+    Skupina1 = 1
+    Skupina2 = 2
+    Skupina3 = 3
+    ''' <summary>Samostatne pravidlo mimo strukturu skladu.</summary>
+    Oddelena = 5
 End Enum
 End Namespace

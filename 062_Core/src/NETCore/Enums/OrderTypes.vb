@@ -1,0 +1,12 @@
+Namespace NETCore.Enums
+''' <summary>
+''' Druh objednavky odberatele (rezimy objednavani partnera).
+''' </summary>
+Public Enum OrderTypes
+    Standard = 0
+    Intraday = 1
+    PersonalFast = 2
+    Stock = 3
+    StockProducent = 4
+End Enum
+End Namespace
