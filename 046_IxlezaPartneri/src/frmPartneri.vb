@@ -166,14 +166,14 @@ Public Class frmPartneri
             "           SYSTEM_Kontakty.DIC_2 AS IC_DPH, " &
             "           SYSTEM_Kontakty.Poznamka_1, " &
             "           SYSTEM_Kontakty.DatumZavedeni, " &
-            "           " & Translator.TSQLYesNo("isnull(SYSTEM_Kontakty.PlatceDPH,0)", "PlatceDPH") & ", " &
-            "           " & Translator.TSQLYesNo("isnull(SYSTEM_Kontakty.JeOdberatel,0)", "JeOdberatel") & ", " &
-            "           " & Translator.TSQLYesNo("isnull(SYSTEM_Kontakty.JeDodavatel,0)", "JeDodavatel") & ", " &
-            "           " & Translator.TSQLYesNo("isnull(SYSTEM_Kontakty.JeKonkurence,0)", "JeKonkurence") & ", " &
+            "           " & Core.Translator.TSQLYesNo("isnull(SYSTEM_Kontakty.PlatceDPH,0)", "PlatceDPH") & ", " &
+            "           " & Core.Translator.TSQLYesNo("isnull(SYSTEM_Kontakty.JeOdberatel,0)", "JeOdberatel") & ", " &
+            "           " & Core.Translator.TSQLYesNo("isnull(SYSTEM_Kontakty.JeDodavatel,0)", "JeDodavatel") & ", " &
+            "           " & Core.Translator.TSQLYesNo("isnull(SYSTEM_Kontakty.JeKonkurence,0)", "JeKonkurence") & ", " &
             "           std_Uzivatele.Uzivatel AS Uzivatel_Zavedl, " &
             "           DOPRAVA_CIS_SkupinyDoprav.NazevDopravy, " &
             "           " & Translator.TSQLPaymentType("isnull(SYSTEM_Kontakty.VychoziFormaUhrady,1)", "FormaUhrady") & ", " &
-            "           " & Translator.TSQLDynamic("GLOBAL_Cenovehladiny.Nazev") & "  AS Cenova_Hladina, " &
+            "           " & Core.Translator.TSQLDynamic("GLOBAL_Cenovehladiny.Nazev") & "  AS Cenova_Hladina, " &
             "           SYSTEM_Kontakty.JeDodavatel_Zkratka AS Zkratka_Dodavatele, " &
             "           v_KONTAKTY_Hlavnibankucet.Ucet , " &
             "           v_KONTAKTY_Hlavnibankucet.Mena," &
@@ -186,9 +186,9 @@ Public Class frmPartneri
             "          CASE WHEN isnull(Slevy.Pocet,0) > 0 THEN '" & TSaver.TranslateObject("ANO") & " (' + ltrim(convert(nvarchar(4),Slevy.Pocet)) + 'x)' ELSE '" & TSaver.TranslateObject("NE") & "' END as DodatecneSlevy, " &
           "          isnull(GLOBAL_PriceAreas.Nazev,'" & TSaver.TranslateObject("(základní)") & "') as RegCenik, " &
            "          isnull(Objednavky_Skupina,'') as Objednavky_Skupina, " &
-        "           " & Translator.TSQLYesNo("isnull(SYSTEM_Kontakty.PevnyKurz,0)", "PevnyKurz") & ", " &
+        "           " & Core.Translator.TSQLYesNo("isnull(SYSTEM_Kontakty.PevnyKurz,0)", "PevnyKurz") & ", " &
                 "  				SYSTEM_Kontakty.PevnyKurzHodnota, " &
-           "           " & Translator.TSQLYesNo("(CASE WHEN isnull(RezimObjednavek.active,0) > 0 THEN 1 ELSE 0 END)", "Objednavky") & ", " &
+           "           " & Core.Translator.TSQLYesNo("(CASE WHEN isnull(RezimObjednavek.active,0) > 0 THEN 1 ELSE 0 END)", "Objednavky") & ", " &
                 "  				CASE " &
                 "				WHEN isnull(SYSTEM_Kontakty_Settings.BonusPointsType,0)=" & 0 & " THEN '" & TSaver.TranslateObject("Vypnuto") & "' " &
                 "				WHEN isnull(SYSTEM_Kontakty_Settings.BonusPointsType,0)=" & 1 & " THEN '" & TSaver.TranslateObject("Systémové") & "' " &

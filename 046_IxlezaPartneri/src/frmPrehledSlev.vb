@@ -196,10 +196,10 @@ Public Class frmPrehledSlev
 
         ' Captions come from the translator by numeric ID, and the column keys must match the
         ' query aliases.
-        e.Layout.Bands(0).Columns("Typ").Header.Caption = Core.NETCore.Translator.LocalizedString(709)
-        e.Layout.Bands(0).Columns("NazevSkupiny").Header.Caption = Core.NETCore.Translator.LocalizedString(710)
-        e.Layout.Bands(0).Columns("NezevDodavatele").Header.Caption = Core.NETCore.Translator.LocalizedString(711)
-        e.Layout.Bands(0).Columns("Rabat_Procenta").Header.Caption = Core.NETCore.Translator.LocalizedString(712) & " %"
+        e.Layout.Bands(0).Columns("Typ").Header.Caption = Core.Translator.LocalizedString(709)
+        e.Layout.Bands(0).Columns("NazevSkupiny").Header.Caption = Core.Translator.LocalizedString(710)
+        e.Layout.Bands(0).Columns("NezevDodavatele").Header.Caption = Core.Translator.LocalizedString(711)
+        e.Layout.Bands(0).Columns("Rabat_Procenta").Header.Caption = Core.Translator.LocalizedString(712) & " %"
 
 
         ' Shows the supplier column ahead of the group name, although the query returns it after.

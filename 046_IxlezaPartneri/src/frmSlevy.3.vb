@@ -58,7 +58,7 @@ Partial Public Class frmSlevy
                 ' of 8 it gives 8.
                 c.CommandText = "SELECT" & _
                                 "							SKLAD_CIS_ProduktoveSkupiny.ID, " & _
-                                "								" & Translator.TSQLDynamic("SKLAD_CIS_ProduktoveSkupiny.Nazev") & "  as Nazev, " & _
+                                "								" & Core.Translator.TSQLDynamic("SKLAD_CIS_ProduktoveSkupiny.Nazev") & "  as Nazev, " & _
                                 "                               CASE WHEN  MarzeZaklad.ID_Skupina is null THEN 0 ELSE 1 END as Level , " & _
                                 "                               isnull(MarzeZaklad.Rabat_Procenta,isnull(MarzeGlobal.Rabat_Procenta,0.0)) as RabatZaklad, " & _
                                 "                               MarzeNavic.Rabat_Procenta as RabatNavic, " & _
@@ -153,7 +153,7 @@ Partial Public Class frmSlevy
                 ' its subgroups; either being positive marks the row with an arrow image. Sorting
                 ' by name fixes the order of the children.
                 c.CommandText = "SELECT         SKLAD_CIS_ProduktoveSkupiny.ID, " & _
-                                "				" & Translator.TSQLDynamic("SKLAD_CIS_ProduktoveSkupiny.Nazev") & "  as Nazev, " & _
+                                "				" & Core.Translator.TSQLDynamic("SKLAD_CIS_ProduktoveSkupiny.Nazev") & "  as Nazev, " & _
                                 "				PocetSortimentu.Pocet as PS , " & _
                                 "				PocetPodskupin.Pocet as PP , " & _
                                 "               CASE WHEN  MarzeZaklad.ID_Skupina is null THEN 0 ELSE 1 END as Level , " & _
@@ -266,7 +266,7 @@ Partial Public Class frmSlevy
                 ' pass, since each row is hung under an existing level-1 node.
                 c.CommandText = "SELECT					SKLAD_CIS_ProduktoveSkupiny.ID, " & _
                                 "								SKLAD_CIS_ProduktoveSkupiny.ID_Parent, " & _
-                                "				" & Translator.TSQLDynamic("SKLAD_CIS_ProduktoveSkupiny.Nazev") & "  as Nazev, " & _
+                                "				" & Core.Translator.TSQLDynamic("SKLAD_CIS_ProduktoveSkupiny.Nazev") & "  as Nazev, " & _
                                 "								PocetSortimentu.Pocet as PS, " & _
                                 "                               CASE WHEN  MarzeZaklad.ID_Skupina is null THEN 0 ELSE 1 END as Level , " & _
                                 "                               isnull(MarzeZaklad.Rabat_Procenta,isnull(MarzeGlobal.Rabat_Procenta,0.0)) as RabatZaklad, " & _

@@ -350,6 +350,11 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Class UltraComboEditor
         Inherits ComboBox
         Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>Removes the items and the value.</summary>
+        Public Sub Clear()
+            Items.Clear()
+            Text = ""
+        End Sub
         ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub

@@ -349,6 +349,9 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType)
             Grid.AutoResizeColumns(If(includeHeader, DataGridViewAutoSizeColumnsMode.AllCells, DataGridViewAutoSizeColumnsMode.DisplayedCellsExceptHeader))
         End Sub
+        Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType, includeSummaries As Boolean)
+            PerformAutoResizeColumns(includeHeader, type)
+        End Sub
         Public Sub Reset()
         End Sub
     End Class
@@ -1149,8 +1152,11 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Items.Cast(Of Object).ToArray
             End Get
         End Property
-        Public Function GetEnumerator() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
-            Return Items.GetEnumerator
+        Public Function GetEnumerator() As RowEnumerator
+            Return New RowEnumerator(Items.ToList)
+        End Function
+        Private Function GetEnumerator2() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
+            Return GetEnumerator()
         End Function
         Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
             Return GetEnumerator()

@@ -1,6 +1,22 @@
 ' Stand-in for Infragistics (Infragistics.Win): event arguments of the tree's cells (trees with
 ' column sets), the list view's check-state change and the grid's group-by rows.
 
+Namespace Infragistics.Win
+
+    Public Enum BackHatchStyle
+        [Default] = 0 : None : Horizontal : Vertical : Cross : DiagonalCross
+    End Enum
+
+End Namespace
+
+Namespace Infragistics.Win.Misc
+
+    Public Enum SplitButtonDisplayStyle
+        [Default] = 0 : Normal : DropDownButtonOnly : DropDownOnly
+    End Enum
+
+End Namespace
+
 Namespace Infragistics.Win.UltraWinTree
 
     Public Enum AllowCellEdit
@@ -146,6 +162,35 @@ Namespace Infragistics.Win.UltraWinGrid
 End Namespace
 
 Namespace Infragistics.Win.UltraWinGrid
+
+    ''' <summary>Walks a copy of the selected rows, so rows may be deleted while walking.</summary>
+    Public Class RowEnumerator
+        Implements IEnumerator(Of UltraGridRow)
+        Private ReadOnly _rows As List(Of UltraGridRow)
+        Private _i As Integer = -1
+        Public Sub New(rows As List(Of UltraGridRow))
+            _rows = rows
+        End Sub
+        Public ReadOnly Property Current As UltraGridRow Implements IEnumerator(Of UltraGridRow).Current
+            Get
+                Return _rows(_i)
+            End Get
+        End Property
+        Private ReadOnly Property Current1 As Object Implements IEnumerator.Current
+            Get
+                Return Current
+            End Get
+        End Property
+        Public Function MoveNext() As Boolean Implements IEnumerator.MoveNext
+            _i += 1
+            Return _i < _rows.Count
+        End Function
+        Public Sub Reset() Implements IEnumerator.Reset
+            _i = -1
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+    End Class
 
     Public Enum GroupByBoxStyle
         [Default] = 0 : Full : Compact
