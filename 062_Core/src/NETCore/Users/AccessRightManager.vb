@@ -4,6 +4,11 @@ Namespace NETCore.Users
 ''' </summary>
 Public Class AccessRightManager
 
+    ''' <summary>Prava overovana jmenem pres OveritOpravneni (UZIVATELE_Opravneni_Pristupy.ID_Opravneni).</summary>
+    Public Enum Opravneni
+        PartneriBonusPointsEditSetting = 4631
+    End Enum
+
     ''' <summary>
     ''' True, kdyz je prihlaseny uzivatel supervisor nebo ma pravo IDOpravneni povoleno
     ''' (Authorized=1). Bez prava se s Zprava=True zobrazi hlaseni.

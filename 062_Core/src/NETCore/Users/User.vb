@@ -104,6 +104,7 @@ Public Class User
         Partneri = 5
         Provozovny = 6
         ktCRM = 7
+        Licence = 8
     End Enum
 
     ''' <summary>

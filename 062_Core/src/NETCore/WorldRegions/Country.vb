@@ -6,10 +6,15 @@ Namespace NETCore.WorldRegions
     Public Class Country
         Inherits Global.Core.Shared.Country
 
+        ''' <summary>ID statu firmy (CZ), vychozi stat novych partneru.</summary>
+        Public Overloads Shared Function CountryID() As Integer
+            Return CountryID("CZ")
+        End Function
+
         ''' <summary>
         ''' ID statu s kodem ISO (napr. "CZ"), nebo -1.
         ''' </summary>
-        Public Shared Function CountryID(ByVal ISO2 As String) As Integer
+        Public Overloads Shared Function CountryID(ByVal ISO2 As String) As Integer
             Dim cmd As New SqlClient.SqlCommand("SELECT ID FROM a_Ciselnik with (nolock) WHERE CiselnikID=5 AND Val_2=@ISO", Database.Connection)
             cmd.Parameters.AddWithValue("@ISO", Trim(ISO2 & "").ToUpper)
             Dim o As Object = cmd.ExecuteScalar()

@@ -30,5 +30,16 @@ Public Enum Events
     ''' <summary>Prihlaseni partnera pres internetove rozhrani (ESHOP_CustomerLogIn).</summary>
     PublicUserLogin = 1005
     EventGoOnline_DoRefreshUI = -98
+    ''' <summary>Licence partneru (GLOBAL_Tasks s LIC_IDPartner) pridana, zmenena, odebrana.</summary>
+    Licence_Add = 4601
+    Licence_pridana = 4601
+    Licence_Edit = 4602
+    Licence_zmena = 4602
+    Licence_Delete = 4603
+    Licence_odebrana = 4603
+    ''' <summary>Naplanovana uloha (GLOBAL_Tasks) pridana, zmenena, odebrana.</summary>
+    TaskAdd = 4611
+    TaskEdit = 4612
+    TaskDelete = 4613
 End Enum
 End Namespace
