@@ -768,7 +768,7 @@ Public Class Partner
     ''' <summary>Zkopiruje cenove nastaveni (hladina, oblast, rezim, meny) partnera IDZdroj na partnery v seznamu.</summary>
     Public Shared Sub CopyPriceSetting(ByVal IDZdroj As Integer, ByVal Partneri As Collection)
         For Each IDCil As Object In Partneri
-            Dim cm As New SqlCommand("UPDATE C SET ID_CenovaHladina=Z.ID_CenovaHladina, ID_CenovaOblast=Z.ID_CenovaOblast, Price_CustomerMode=Z.Price_CustomerMode, ID_Mena=Z.ID_Mena, ID_MenaCenik=Z.ID_MenaCenik FROM SYSTEM_Kontakty C, SYSTEM_Kontakty Z WHERE C.ID=@Cil AND Z.ID=@Zdroj", Database.Connection)
+            Dim cm As New SqlCommand("UPDATE C SET CenovaSkupina=Z.CenovaSkupina, ID_Area=Z.ID_Area, Price_CustomerMode=Z.Price_CustomerMode, ID_Mena=Z.ID_Mena, ID_MenaCenik=Z.ID_MenaCenik FROM SYSTEM_Kontakty C, SYSTEM_Kontakty Z WHERE C.ID=@Cil AND Z.ID=@Zdroj", Database.Connection)
             Try
                 cm.Parameters.AddWithValue("@Cil", CInt(IDCil))
                 cm.Parameters.AddWithValue("@Zdroj", IDZdroj)

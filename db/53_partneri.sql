@@ -1,0 +1,173 @@
+-- 046 Partneri: the partner settings that Core's Partner reads and writes as SYSTEM_Kontakty
+-- columns (order modes, e-shop sync, specification, invoicing, default reports, price setting).
+ALTER TABLE SYSTEM_Kontakty ADD
+    AutoFinisherAggregateSplitByDeliveryAddress int NULL,
+    AutoFinisherAggregateSplitByTransport int NULL,
+    AutoFinisherCashDocOverloadBehavior int NULL,
+    AutoFinisherCashInvoiceOverloadBehavior int NULL,
+    AutoFinisherCorrectionItemsBehavior int NULL,
+    AutoFinisherCreditOverloadBehavior int NULL,
+    BonusPointsProfil int NULL,
+    BonusPointsType int NULL,
+    CustomOrderOption int NULL,
+    CustomOrderProfileID int NULL,
+    CustomOrder_BasicAllow int NULL,
+    CustomOrder_BasicIDAlternativeStock int NULL,
+    CustomOrder_BasicIDTransport int NULL,
+    CustomOrder_BasicTakeBO int NULL,
+    CustomOrder_IntradayAllow int NULL,
+    CustomOrder_IntradayIDAlternativeStock int NULL,
+    CustomOrder_IntradayIDTransport int NULL,
+    CustomOrder_IntradayTakeBO int NULL,
+    CustomOrder_PersonalFastAllow int NULL,
+    CustomOrder_PersonalFastIDAlternativeStock int NULL,
+    CustomOrder_PersonalFastTakeBO int NULL,
+    CustomOrder_StockAllow int NULL,
+    CustomOrder_StockIDAlternativeStock int NULL,
+    CustomOrder_StockIDTransport int NULL,
+    CustomOrder_StockTakeBO int NULL,
+    CustomOrder_StockProducentAllow int NULL,
+    CustomOrder_StockProducentIDAlternativeStock int NULL,
+    CustomOrder_StockProducentIDTransport int NULL,
+    CustomOrder_StockProducentTakeBO int NULL,
+    ExcludeAutoFinisher int NULL,
+    ExtID nvarchar(max) NULL,
+    ExtIDUse int NULL,
+    JeDodavatel int NULL,
+    Osloveni nvarchar(max) NULL,
+    PaymentTypeCorrection int NULL,
+    PlatceDPH int NULL,
+    PredkontaceByPartner nvarchar(max) NULL,
+    PredkontaceUse int NULL,
+    PriceListExportXMLConfig nvarchar(max) NULL,
+    Refakturace int NULL,
+    RefakturaceProcenta float NULL,
+    RequireDeliveryConfirmation int NULL,
+    SPECConfiguration int NULL,
+    SPECDOCLineEnabled int NULL,
+    SPECDOCLineNumber int NULL,
+    SPECVATBase float NULL,
+    SPECVATEnabled int NULL,
+    SPECVATReduced float NULL,
+    SYNCChargePercent_Merged float NULL,
+    SYNCChargePercent_Separate float NULL,
+    SYNCEnabled int NULL,
+    SYNCLogin nvarchar(max) NULL,
+    SYNCPwd nvarchar(max) NULL,
+    SkupinaObjednavek int NULL,
+    VariableSymbol nvarchar(max) NULL,
+    DefaultReport_Faktury int NULL,
+    DefaultReport_Paragony int NULL,
+    DefaultReport_Dobropisy int NULL,
+    DefaultReport_Vydejky int NULL,
+    DefaultReport_OrdersToSupplier int NULL,
+    ID_Prijemce int NULL,
+    CenovaSkupina int NULL,
+    ID_Area int NULL,
+    Price_CustomerMode int NULL,
+    ID_Mena int NULL,
+    ID_MenaCenik int NULL
+GO
+
+-- Warnings shown on a partner's card (Add_Vystraha, ctlVystraha; Partner.get_MaVystrahy).
+CREATE TABLE SYSTEM_Kontakty_Vystrahy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    Vystraha nvarchar(max) NULL,
+    Deleted int NULL,
+    DeletedDate datetime NULL,
+    DeletedIDUzivatel int NULL
+)
+GO
+
+-- A partner's phones, e-mails and other contacts (AX_Kontakty_Telefony; Partner.AddKontakt).
+CREATE TABLE SYSTEM_Kontakty_SeznamKontaktu (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    ID_Typ int NULL,
+    ObsahKontaktu nvarchar(255) NULL,
+    Popis nvarchar(255) NULL,
+    TypO int NULL,
+    TypA int NULL,
+    TypT int NULL
+)
+GO
+
+-- Code lists of the partner card: order groups, credit ratings, ordering profiles.
+CREATE TABLE SYSTEM_Kontakty_SkupinyObjednavek (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_CIS_Bonita (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    Popis nvarchar(255) NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_Settings_Profiles (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ProfileName nvarchar(80) NULL
+)
+GO
+
+-- Items added to a partner's documents automatically (sctlAutomatickePolozky).
+CREATE TABLE SYSTEM_Kontakty_AutomatickePolozky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    ID_Produkt int NULL,
+    Mnozstvi float NULL,
+    Popis nvarchar(255) NULL
+)
+GO
+
+-- Product groups linked to a partner (ctlMeziskupinySpojeni).
+CREATE TABLE SKLAD_MeziskupinySpojeni (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    ID_Skupina int NULL
+)
+GO
+
+-- Numbered texts (Translator.LocalizedString), per language.
+CREATE TABLE GLOBAL_LocalizedStrings (
+    ID int NOT NULL,
+    Lang nvarchar(10) NULL,
+    Text nvarchar(max) NULL
+)
+GO
+
+-- User roles: what a role hides in prices and what it sees in each section (User.RoleOption).
+ALTER TABLE UZIVATELE ADD ID_Role int NULL
+GO
+
+CREATE TABLE UZIVATELE_Role (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    HideSupplier int NULL,
+    HideBuyPrice int NULL
+)
+GO
+
+CREATE TABLE UZIVATELE_Role_Sekce (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Role int NULL,
+    Sekce int NULL,
+    Moznost int NULL
+)
+GO
+
+-- A supplier's delivery times (ctlDeliveryTimes; 038 SettingForIxlezaWeb.GetDeliveryTimes).
+CREATE TABLE DELIVERY_Times (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDTyp int NULL,
+    IDStredisko int NULL,
+    IDDodavatel int NULL,
+    TimeFromHour int NULL,
+    TimeFromMinute int NULL,
+    DeliveryHour int NULL,
+    DeliveryMinute int NULL
+)
+GO
