@@ -62,6 +62,20 @@ ALTER TABLE SYSTEM_Kontakty ADD
     DefaultReport_Vydejky int NULL,
     DefaultReport_OrdersToSupplier int NULL,
     ID_Prijemce int NULL,
+    OnlineWS int NULL,
+    OnlineWSType int NULL,
+    OnlineWSUpdateOFFLine int NULL,
+    UsePrefixResolution int NULL,
+    UseBrandResolution int NULL,
+    NavyseniNakupniCenyProcenta float NULL,
+    EDIAvailability int NULL,
+    EDIAutomatedOrderEnabled int NULL,
+    EDIDontUseMinicross int NULL,
+    EDIPercentCharge float NULL,
+    EDISendCustomInfo int NULL,
+    EDISupplierWSType int NULL,
+    EDIUseStrediskoLogin int NULL,
+    EDIUseSupplierInternalCode int NULL,
     CenovaSkupina int NULL,
     ID_Area int NULL,
     Price_CustomerMode int NULL,
@@ -170,4 +184,89 @@ CREATE TABLE DELIVERY_Times (
     DeliveryHour int NULL,
     DeliveryMinute int NULL
 )
+GO
+
+-- A supplier's price lists: standard, price-portal (EP) and original-parts (OE) lists.
+CREATE TABLE SYSTEM_Kontakty_Cenik (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    Cizi_Kod nvarchar(100) NULL,
+    Cizi_Nazev nvarchar(255) NULL,
+    Cizi_vyrobni_cislo nvarchar(100) NULL,
+    Znacka nvarchar(100) NULL,
+    Prefix nvarchar(50) NULL,
+    Cena float NULL,
+    MinMnozstvi float NULL,
+    Datum datetime NULL,
+    Datum_Akt datetime NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_CenikEP (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    Cizi_Kod nvarchar(100) NULL,
+    Cizi_Nazev nvarchar(255) NULL,
+    Cizi_vyrobni_cislo nvarchar(100) NULL,
+    Znacka nvarchar(100) NULL,
+    Prefix nvarchar(50) NULL,
+    Cena float NULL,
+    ID_Mena int NULL,
+    Mena nvarchar(10) NULL,
+    MinMnozstvi float NULL,
+    Datum datetime NULL,
+    Datum_Akt datetime NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_CenikOE (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Partner int NULL,
+    OENumber nvarchar(100) NULL,
+    OEBrand nvarchar(100) NULL,
+    OEName nvarchar(255) NULL,
+    BuyPrice float NULL,
+    SellPrice float NULL,
+    SortGroup nvarchar(100) NULL,
+    SortSubgroup nvarchar(100) NULL,
+    SortSortiment nvarchar(100) NULL,
+    DateCreated datetime NULL,
+    DateUpdated datetime NULL
+)
+GO
+
+-- Minicross: a supplier's code (with brand and prefix) for one of our products.
+CREATE TABLE SYSTEM_Kontakty_Cross (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    ID_Produkt int NULL,
+    Cizi_Kod nvarchar(100) NULL,
+    Znacka nvarchar(100) NULL,
+    Prefix nvarchar(50) NULL,
+    Is_True int NULL,
+    UnitPerPackage float NULL,
+    IDUserCreated int NULL,
+    DateCreated datetime NULL,
+    IDUserUpdated int NULL,
+    DateUpdated datetime NULL
+)
+GO
+
+-- A supplier's stock by its own codes (StavySkladu), matched to products through the minicross.
+CREATE TABLE SYSTEM_Kontakty_Dodavatele_StavSkladu (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Partner int NULL,
+    ID_Produkt int NULL,
+    Kod_Zbozi nvarchar(100) NULL,
+    Znacka nvarchar(100) NULL,
+    Prefix nvarchar(50) NULL,
+    MJ_Skladem float NULL,
+    Pobocka nvarchar(100) NULL,
+    IDPobocka int NULL,
+    DatumAktualizace datetime NULL,
+    Datum_FTP datetime NULL
+)
+GO
+
+ALTER TABLE SKLAD_Produkty ADD Price_PevnaNakupni float NULL
 GO
