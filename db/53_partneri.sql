@@ -76,6 +76,31 @@ ALTER TABLE SYSTEM_Kontakty ADD
     EDISupplierWSType int NULL,
     EDIUseStrediskoLogin int NULL,
     EDIUseSupplierInternalCode int NULL,
+    Eshop_EnableChildRegistration int NULL,
+    Eshop_IndividualZamykaniUctu int NULL,
+    Eshop_IndividualZamykaniUctu_PocetHledani int NULL,
+    Eshop_ViewBonusInfo int NULL,
+    Eshop_ViewDiscount int NULL,
+    Eshop_ViewInvoices int NULL,
+    Eshop_ViewMechanicalItemsDetail int NULL,
+    Eshop_ViewOrders int NULL,
+    Eshop_ViewSellInfo int NULL,
+    Eshop_ZablokovatDenniSlevy int NULL,
+    Eshop_ZobrazitCislaSkupin int NULL,
+    Eshop_ZpetneListyRights int NULL,
+    ViewTypeStock int NULL,
+    TecRMI int NULL,
+    Subshop int NULL,
+    Mechanic int NULL,
+    LAXIMO int NULL,
+    ID_Zavedl int NULL,
+    Datum_Zavedeni datetime NULL,
+    Price_GlobalPricing int NULL,
+    Eshop_IDProvozovna int NULL,
+    Eshop_IDSklad int NULL,
+    ICDPH nvarchar(20) NULL,
+    Eshop_Login nvarchar(100) NULL,
+    Eshop_Heslo nvarchar(100) NULL,
     CenovaSkupina int NULL,
     ID_Area int NULL,
     Price_CustomerMode int NULL,
@@ -269,4 +294,17 @@ CREATE TABLE SYSTEM_Kontakty_Dodavatele_StavSkladu (
 GO
 
 ALTER TABLE SKLAD_Produkty ADD Price_PevnaNakupni float NULL
+GO
+
+-- Import sessions (ImportSessions: who imported which file, when, with what result).
+CREATE TABLE IMPORT_Sessions (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(255) NULL,
+    Popis nvarchar(max) NULL,
+    Soubor nvarchar(500) NULL,
+    ID_Uzivatel int NULL,
+    Zacatek datetime NULL,
+    Konec datetime NULL,
+    Vysledek nvarchar(max) NULL
+)
 GO

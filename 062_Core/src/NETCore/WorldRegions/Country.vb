@@ -6,6 +6,18 @@ Namespace NETCore.WorldRegions
     Public Class Country
         Inherits Global.Core.Shared.Country
 
+        ''' <summary>ID statu podle nazvu nebo kodu ISO (Val_1 / Val_2 ciselniku statu); -1, kdyz neni.</summary>
+        Public Overloads Shared ReadOnly Property Country(ByVal NazevNeboKod As String) As Integer
+            Get
+                Dim cm As New SqlCommand("SELECT TOP 1 ID FROM a_Ciselnik with (nolock) WHERE CiselnikID=5 AND (Val_1=@S OR Val_2=@S)", Database.Connection)
+                cm.Parameters.AddWithValue("@S", Trim(NazevNeboKod & ""))
+                Dim o As Object = cm.ExecuteScalar()
+                Database.Close(cm)
+                If o Is Nothing OrElse IsDBNull(o) Then Return -1
+                Return CInt(o)
+            End Get
+        End Property
+
         ''' <summary>ID statu firmy (CZ), vychozi stat novych partneru.</summary>
         Public Overloads Shared Function CountryID() As Integer
             Return CountryID("CZ")

@@ -1,0 +1,248 @@
+Namespace NETCore.Eshop.Configuration
+    ''' <summary>Nastaveni e-shopu pro zakaznika (sloupce SYSTEM_Kontakty).</summary>
+    Public Class Customer
+
+        Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
+            Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                Dim v As Object = cm.ExecuteScalar()
+                If IsDBNull(v) Then Return Nothing
+                Return v
+            Finally
+                Database.Close(cm)
+            End Try
+        End Function
+
+        Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
+            Dim cm As New SqlCommand("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Value", Value)
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Sub
+
+        Public Shared Property Eshop_EnableChildRegistration(ByVal ID As Integer) As Boolean
+            Get
+                Return Val(Hodnota(ID, "Eshop_EnableChildRegistration") & "") <> 0
+            End Get
+            Set(ByVal Value As Boolean)
+                Nastavit(ID, "Eshop_EnableChildRegistration", If(Value, 1, 0))
+            End Set
+        End Property
+
+        Public Shared Property Eshop_IndividualZamykaniUctu(ByVal ID As Integer) As Boolean
+            Get
+                Return Val(Hodnota(ID, "Eshop_IndividualZamykaniUctu") & "") <> 0
+            End Get
+            Set(ByVal Value As Boolean)
+                Nastavit(ID, "Eshop_IndividualZamykaniUctu", If(Value, 1, 0))
+            End Set
+        End Property
+
+        Public Shared Property Eshop_IndividualZamykaniUctu_PocetHledani(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "Eshop_IndividualZamykaniUctu_PocetHledani") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "Eshop_IndividualZamykaniUctu_PocetHledani", Value)
+            End Set
+        End Property
+
+        Public Shared Property Eshop_ViewBonusInfo(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "Eshop_ViewBonusInfo") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "Eshop_ViewBonusInfo", Value)
+            End Set
+        End Property
+
+        Public Shared Property Eshop_ViewDiscount(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "Eshop_ViewDiscount") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "Eshop_ViewDiscount", Value)
+            End Set
+        End Property
+
+        Public Shared Property Eshop_ViewInvoices(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "Eshop_ViewInvoices") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "Eshop_ViewInvoices", Value)
+            End Set
+        End Property
+
+        Public Shared Property Eshop_ViewMechanicalItemsDetail(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "Eshop_ViewMechanicalItemsDetail") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "Eshop_ViewMechanicalItemsDetail", Value)
+            End Set
+        End Property
+
+        Public Shared Property Eshop_ViewOrders(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "Eshop_ViewOrders") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "Eshop_ViewOrders", Value)
+            End Set
+        End Property
+
+        Public Shared Property Eshop_ViewSellInfo(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "Eshop_ViewSellInfo") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "Eshop_ViewSellInfo", Value)
+            End Set
+        End Property
+
+        Public Shared Property Eshop_ZablokovatDenniSlevy(ByVal ID As Integer) As Boolean
+            Get
+                Return Val(Hodnota(ID, "Eshop_ZablokovatDenniSlevy") & "") <> 0
+            End Get
+            Set(ByVal Value As Boolean)
+                Nastavit(ID, "Eshop_ZablokovatDenniSlevy", If(Value, 1, 0))
+            End Set
+        End Property
+
+        Public Shared Property Eshop_ZobrazitCislaSkupin(ByVal ID As Integer) As Boolean
+            Get
+                Return Val(Hodnota(ID, "Eshop_ZobrazitCislaSkupin") & "") <> 0
+            End Get
+            Set(ByVal Value As Boolean)
+                Nastavit(ID, "Eshop_ZobrazitCislaSkupin", If(Value, 1, 0))
+            End Set
+        End Property
+
+        Public Shared Property Eshop_ZpetneListyRights(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "Eshop_ZpetneListyRights") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "Eshop_ZpetneListyRights", Value)
+            End Set
+        End Property
+
+        Public Shared Property ViewTypeStock(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "ViewTypeStock") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "ViewTypeStock", Value)
+            End Set
+        End Property
+
+        ''' <summary>Zda e-shop zakaznikovi zobrazi zalozku (0 ano, 1 ne, 2 jen hlavnimu uctu).</summary>
+        Public Shared Sub LoadList_TabViewTypes(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer)
+            Cbo.Items.Clear()
+            Cbo.Items.Add(0, Ixleza.Controls.TSaver.TranslateObject("Zobrazit"))
+            Cbo.Items.Add(1, Ixleza.Controls.TSaver.TranslateObject("Skrýt"))
+            Cbo.Items.Add(2, Ixleza.Controls.TSaver.TranslateObject("Jen hlavnímu účtu"))
+            Cbo.Value = Selected
+        End Sub
+
+        ''' <summary>Jak e-shop ukaze stav skladu.</summary>
+        Public Shared Sub LoadList_StockViewTypes(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer)
+            Cbo.Items.Clear()
+            Cbo.Items.Add(0, Ixleza.Controls.TSaver.TranslateObject("Množství"))
+            Cbo.Items.Add(1, Ixleza.Controls.TSaver.TranslateObject("Skladem / není skladem"))
+            Cbo.Items.Add(2, Ixleza.Controls.TSaver.TranslateObject("Nezobrazovat"))
+            Cbo.Value = Selected
+        End Sub
+
+        ''' <summary>Prava zakaznika k zpetnym listum v e-shopu.</summary>
+        Public Shared Sub LoadList_EshopZpetneListyRights(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer)
+            Cbo.Items.Clear()
+            Cbo.Items.Add(0, Ixleza.Controls.TSaver.TranslateObject("Nepovoleno"))
+            Cbo.Items.Add(1, Ixleza.Controls.TSaver.TranslateObject("Jen prohlížet"))
+            Cbo.Items.Add(2, Ixleza.Controls.TSaver.TranslateObject("Vytvářet"))
+            Cbo.Value = Selected
+        End Sub
+
+    End Class
+
+    ''' <summary>Rozsirene sluzby e-shopu zakaznika (sloupce SYSTEM_Kontakty).</summary>
+    Public Class CustomerAdvancedServices
+
+        Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
+            Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                Dim v As Object = cm.ExecuteScalar()
+                If IsDBNull(v) Then Return Nothing
+                Return v
+            Finally
+                Database.Close(cm)
+            End Try
+        End Function
+
+        Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
+            Dim cm As New SqlCommand("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Value", Value)
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Sub
+
+        Public Shared Property TecRMI(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "TecRMI") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "TecRMI", Value)
+            End Set
+        End Property
+
+        Public Shared Property Subshop(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "Subshop") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "Subshop", Value)
+            End Set
+        End Property
+
+        Public Shared Property Mechanic(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "Mechanic") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "Mechanic", Value)
+            End Set
+        End Property
+
+        Public Shared Property LAXIMO(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "LAXIMO") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "LAXIMO", Value)
+            End Set
+        End Property
+
+        ''' <summary>Volby rozsirene sluzby e-shopu (nedostupna, povolena, jen hlavnimu uctu ...); parametry rikaji, ktere volby nabidnout.</summary>
+        Public Shared Sub FillListOfAdvancedServiceOptions(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer, ByVal Vychozi As Boolean, ByVal Zakazano As Boolean, ByVal Povoleno As Boolean, ByVal HlavniUcet As Boolean, ByVal VsechnyUcty As Boolean)
+            Cbo.Items.Clear()
+            If Vychozi Then Cbo.Items.Add(-1, Ixleza.Controls.TSaver.TranslateObject("Podle nastavení e-shopu"))
+            If Zakazano Then Cbo.Items.Add(0, Ixleza.Controls.TSaver.TranslateObject("Zakázáno"))
+            If Povoleno Then Cbo.Items.Add(1, Ixleza.Controls.TSaver.TranslateObject("Povoleno"))
+            If HlavniUcet Then Cbo.Items.Add(2, Ixleza.Controls.TSaver.TranslateObject("Jen hlavní účet"))
+            If VsechnyUcty Then Cbo.Items.Add(3, Ixleza.Controls.TSaver.TranslateObject("Všechny účty"))
+            Cbo.Value = Selected
+        End Sub
+
+    End Class
+End Namespace
