@@ -308,3 +308,42 @@ CREATE TABLE IMPORT_Sessions (
     Vysledek nvarchar(max) NULL
 )
 GO
+
+-- Bonus points: points credited to a partner and points used (ID_Document -1: entered by hand),
+-- and the bonus profiles with their brands.
+CREATE TABLE SYSTEM_Kontakty_BonusPoints (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Partner int NULL,
+    Points float NULL,
+    Date datetime NULL,
+    InfoText nvarchar(150) NULL,
+    UserID int NULL,
+    ID_Document int NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_BonusPointsUsing (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Partner int NULL,
+    Points float NULL,
+    Date datetime NULL,
+    InfoText nvarchar(150) NULL,
+    UserID int NULL,
+    ID_Document int NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_BonusPointsProfiles (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Name nvarchar(100) NULL,
+    ValidFrom datetime NULL,
+    ValidTo datetime NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_BonusPointsProfiles_Brands (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Profile int NULL,
+    BrandName nvarchar(100) NULL
+)
+GO
