@@ -19,6 +19,9 @@ Namespace Infragistics.UltraChart.Shared.Styles
     End Enum
     Public Enum ChartTypeData
         XAxisValues = 0 : XSeries : YAxisValues : YSeries
+        DefaultData
+        CategorySeries
+        XDateTimeYValue
     End Enum
     Public Enum ColorModels
         LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style
@@ -113,6 +116,7 @@ Namespace Infragistics.Win.UltraWinChart
         Public ReadOnly Property MajorGridLines As New ChartGridLines
         Public ReadOnly Property MinorGridLines As New ChartGridLines
         Public ReadOnly Property Margin As New ChartMargin
+        Public ReadOnly Property ScrollScale As New ChartScrollScale
     End Class
     Public Class ChartAxes
         Public Property BackColor As Color
@@ -182,6 +186,11 @@ Namespace Infragistics.Win.UltraWinChart
         Public ReadOnly Property Effects As New ChartEffects
         Public ReadOnly Property Legend As New ChartLegend
         Public ReadOnly Property LineChart As New ChartLineAppearance
+        Public Property AreaChart As New Global.Infragistics.UltraChart.Resources.Appearance.AreaChartAppearance
+        ''' <summary>Draws the chart again from its DataSource.</summary>
+        Public Sub DataBind()
+            Invalidate()
+        End Sub
         Public ReadOnly Property TitleTop As New ChartTitle
         Public ReadOnly Property TitleBottom As New ChartTitle
         Public ReadOnly Property TitleLeft As New ChartTitle
