@@ -347,3 +347,18 @@ CREATE TABLE SYSTEM_Kontakty_BonusPointsProfiles_Brands (
     BrandName nvarchar(100) NULL
 )
 GO
+
+-- Price levels and price areas (regional price lists) that partners are assigned to.
+CREATE TABLE GLOBAL_CenoveHladiny (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    SlevaProcenta float NULL,
+    Referencni int NULL
+)
+GO
+
+CREATE TABLE GLOBAL_PriceAreas (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL
+)
+GO

@@ -1,0 +1,52 @@
+Namespace NETCore.PriceLevels
+''' <summary>Cenove hladiny (GLOBAL_CenoveHladiny): nazev, sleva v procentech, referencni hladina.</summary>
+Public Class PriceLevel
+
+    Friend Shared Function Hodnota(ByVal Sql As String, ByVal ID As Integer) As Object
+        Dim cm As New SqlCommand(Sql, Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Dim v As Object = cm.ExecuteScalar
+            Return If(IsDBNull(v), Nothing, v)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Public Shared Function Name(ByVal ID As Integer) As String
+        Return Trim(Hodnota("SELECT Nazev FROM GLOBAL_CenoveHladiny WHERE ID=@ID", ID) & "")
+    End Function
+
+    Public Shared Function DiscountPercent(ByVal ID As Integer) As Double
+        Return Val(Hodnota("SELECT SlevaProcenta FROM GLOBAL_CenoveHladiny WHERE ID=@ID", ID) & "")
+    End Function
+
+    ''' <summary>Referencni cenova hladina (Referencni=1); -1, kdyz zadna.</summary>
+    Public Shared ReadOnly Property IDReferencePriceLevel As Integer
+        Get
+            Dim cm As New SqlCommand("SELECT TOP 1 ID FROM GLOBAL_CenoveHladiny WHERE isnull(Referencni,0)=1 ORDER BY ID", Database.Connection)
+            Try
+                Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
+                Return If(v > 0, v, -1)
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+    End Property
+
+End Class
+
+''' <summary>Vyber cenove hladiny.</summary>
+Public Class UI
+
+    Public Shared Sub FillListOfPriceLevels(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer)
+        PriceAreas.UI.Naplnit(Cbo, "SELECT ID, Nazev FROM GLOBAL_CenoveHladiny ORDER BY Nazev", IDSelected)
+    End Sub
+
+    ''' <summary>Okno s vyberem hladiny; vraci vybrane ID, nebo -1 pri zruseni.</summary>
+    Public Shared Function List(ByVal IDSelected As Integer) As Integer
+        Return PriceAreas.UI.Vyber(Ixleza.Controls.TSaver.TranslateObject("Cenové hladiny"), "SELECT ID, Nazev FROM GLOBAL_CenoveHladiny ORDER BY Nazev", IDSelected)
+    End Function
+
+End Class
+End Namespace
