@@ -82,12 +82,12 @@ Public Class frmExportEshopCenik
 
     Private Sub bg_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bg.DoWork
         Dim sSQL As New SqlClient.SqlCommand
-        Dim objStream As IO.StreamWriter
+        Dim objStream As System.IO.StreamWriter
         Dim Reader As SqlClient.SqlDataReader = Nothing
         sSQL.Connection = Core.NETCore.Database.Connection
         ' The file is created, and any existing one overwritten, before the Try, so a failure to
         ' open it never reaches HandleErr and the Finally does not run.
-        objStream = New IO.StreamWriter(iFile, False, System.Text.Encoding.UTF8)
+        objStream = New System.IO.StreamWriter(iFile, False, System.Text.Encoding.UTF8)
 
         Try
             Me.pgExport.Text = "Export ceníku pro eshop"

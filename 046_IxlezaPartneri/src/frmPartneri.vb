@@ -172,7 +172,7 @@ Public Class frmPartneri
             "           " & Core.Translator.TSQLYesNo("isnull(SYSTEM_Kontakty.JeKonkurence,0)", "JeKonkurence") & ", " &
             "           std_Uzivatele.Uzivatel AS Uzivatel_Zavedl, " &
             "           DOPRAVA_CIS_SkupinyDoprav.NazevDopravy, " &
-            "           " & Translator.TSQLPaymentType("isnull(SYSTEM_Kontakty.VychoziFormaUhrady,1)", "FormaUhrady") & ", " &
+            "           " & Core.Translator.TSQLPaymentType("isnull(SYSTEM_Kontakty.VychoziFormaUhrady,1)", "FormaUhrady") & ", " &
             "           " & Core.Translator.TSQLDynamic("GLOBAL_Cenovehladiny.Nazev") & "  AS Cenova_Hladina, " &
             "           SYSTEM_Kontakty.JeDodavatel_Zkratka AS Zkratka_Dodavatele, " &
             "           v_KONTAKTY_Hlavnibankucet.Ucet , " &

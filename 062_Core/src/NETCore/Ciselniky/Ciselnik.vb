@@ -10,7 +10,7 @@ Public Class Ciselnik
     ''' Naplni Cbo polozkami ciselniku IDCiselnik (text ze sloupce Val_Sloupec) a vybere IDSelected;
     ''' s PrazdnaPolozka je prvni polozka -1 s textem TextPrazdne.
     ''' </summary>
-    Public Shared Sub FillList(ByVal IDCiselnik As Integer, ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Sloupec As Integer, ByVal IDSelected As Integer, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal TextPrazdne As String = "", Optional ByVal SortType As CoreOld.enums_CntrSortType = CoreOld.enums_CntrSortType.None, Optional ByVal SortOrder As CoreOld.enums_CntrSortOrder = CoreOld.enums_CntrSortOrder.Ascending)
+    Public Shared Sub FillList(ByVal IDCiselnik As Integer, ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Sloupec As Integer, Optional ByVal IDSelected As Integer = -1, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal TextPrazdne As String = "", Optional ByVal SortType As CoreOld.enums_CntrSortType = CoreOld.enums_CntrSortType.None, Optional ByVal SortOrder As CoreOld.enums_CntrSortOrder = CoreOld.enums_CntrSortOrder.Ascending)
         Cbo.Items.Clear()
         If PrazdnaPolozka Then Cbo.Items.Add(-1, TextPrazdne)
         Dim sloupecText As String = "Val_" & Math.Max(1, Math.Min(8, Sloupec))

@@ -144,7 +144,7 @@ Public Class Partner
         End Set
     End Property
 
-    Public Shared Property AutoFinisherCashDocOverloadBehavior(ByVal ID As Integer) As Integer
+    Public Shared Property AutoFinisherCashDocOverloadBehavior(ByVal ID As Integer, Optional ByVal VcetneVychozi As Boolean = False) As Integer
         Get
             Return CInt(Val(Hodnota(ID, "AutoFinisherCashDocOverloadBehavior") & ""))
         End Get
@@ -153,7 +153,7 @@ Public Class Partner
         End Set
     End Property
 
-    Public Shared Property AutoFinisherCashInvoiceOverloadBehavior(ByVal ID As Integer) As Integer
+    Public Shared Property AutoFinisherCashInvoiceOverloadBehavior(ByVal ID As Integer, Optional ByVal VcetneVychozi As Boolean = False) As Integer
         Get
             Return CInt(Val(Hodnota(ID, "AutoFinisherCashInvoiceOverloadBehavior") & ""))
         End Get
@@ -162,7 +162,7 @@ Public Class Partner
         End Set
     End Property
 
-    Public Shared Property AutoFinisherCorrectionItemsBehavior(ByVal ID As Integer) As Integer
+    Public Shared Property AutoFinisherCorrectionItemsBehavior(ByVal ID As Integer, Optional ByVal VcetneVychozi As Boolean = False) As Integer
         Get
             Return CInt(Val(Hodnota(ID, "AutoFinisherCorrectionItemsBehavior") & ""))
         End Get
@@ -171,7 +171,7 @@ Public Class Partner
         End Set
     End Property
 
-    Public Shared Property AutoFinisherCreditOverloadBehavior(ByVal ID As Integer) As Integer
+    Public Shared Property AutoFinisherCreditOverloadBehavior(ByVal ID As Integer, Optional ByVal VcetneVychozi As Boolean = False) As Integer
         Get
             Return CInt(Val(Hodnota(ID, "AutoFinisherCreditOverloadBehavior") & ""))
         End Get
@@ -669,10 +669,13 @@ Public Class Partner
     End Property
 
     ''' <summary>Nastaveni exportu ceniku do XML (tentyz sloupec jako PriceListExportXMLConfig).</summary>
-    Public Shared ReadOnly Property PriceListXMLExportXMLConfig(ByVal ID As Integer) As String
+    Public Shared Property PriceListXMLExportXMLConfig(ByVal ID As Integer) As String
         Get
             Return PriceListExportXMLConfig(ID)
         End Get
+        Set(ByVal Value As String)
+            PriceListExportXMLConfig(ID) = Value
+        End Set
     End Property
 
     ''' <summary>Stupen provereni karty (ID_Provereni); uzivatel s nizsim ji nesmi otevrit.</summary>

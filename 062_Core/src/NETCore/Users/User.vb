@@ -154,6 +154,11 @@ Public Class User
         Stredisko_VsechnyVidi = 31
         UzivateleStrediska = 32
         UzivateleStrediskaSPripojenymi = 33
+        StrediskoSkupinaOwned = 34
+        StrediskoSkupina = 35
+        SameUser = 36
+        SameStredisko = 37
+        OwnStredisko = 38
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

@@ -14,7 +14,8 @@ Public Class UI
         Public Property Checked As Boolean = False
     End Class
 
-    Public Shared Sub SeznamSkladu(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Options As WarehouseListOptions)
+    Public Shared Sub SeznamSkladu(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, Optional ByVal Options As WarehouseListOptions = Nothing)
+        If Options Is Nothing Then Options = New WarehouseListOptions
         Cbo.Items.Clear()
         If Options.NullValue Then Cbo.Items.Add(-1, Options.NullText)
         Dim cm As New SqlCommand("SELECT ID, Number, Name FROM PROVOZOVNY_CIS_Sklady" & If(Options.JenHlavni, " WHERE isnull(ID_Parent,-1)<1", "") & " ORDER BY Number, Name", Database.Connection)

@@ -154,6 +154,102 @@ Public Class Dodavatel
         End Set
     End Property
 
+    ''' <summary>Vychozi zpusob importu dokladu EDI od dodavatele.</summary>
+    Public Enum ImportType
+        Undefined = 0
+        Prijemka = 1
+        Objednavka = 2
+    End Enum
+
+    Public Shared Property StandardDeliveryTakeBO(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "StandardDeliveryTakeBO") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "StandardDeliveryTakeBO", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property ReturnDays(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "ReturnDays") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "ReturnDays", Value)
+        End Set
+    End Property
+
+    Public Shared Property MergeWarehouseTo(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "MergeWarehouseTo") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "MergeWarehouseTo", Value)
+        End Set
+    End Property
+
+    Public Shared Property HideWhsOnEshop(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "HideWhsOnEshop") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "HideWhsOnEshop", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property DeliveryTermHours(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "DeliveryTermHours") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "DeliveryTermHours", Value)
+        End Set
+    End Property
+
+    Public Shared Property DeliveryTermDays(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota(ID, "DeliveryTermDays") & ""))
+        End Get
+        Set(ByVal Value As Integer)
+            Nastavit(ID, "DeliveryTermDays", Value)
+        End Set
+    End Property
+
+    Public Shared Property EDIDefaultImportType(ByVal ID As Integer) As ImportType
+        Get
+            Return CType(CInt(Val(Hodnota(ID, "EDIDefaultImportType") & "")), ImportType)
+        End Get
+        Set(ByVal Value As ImportType)
+            Nastavit(ID, "EDIDefaultImportType", CInt(Value))
+        End Set
+    End Property
+
+    Public Shared Property BonusovySystem_IndividualniHodnota(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Hodnota(ID, "BonusovySystem_IndividualniHodnota") & "") <> 0
+        End Get
+        Set(ByVal Value As Boolean)
+            Nastavit(ID, "BonusovySystem_IndividualniHodnota", If(Value, 1, 0))
+        End Set
+    End Property
+
+    Public Shared Property BonusovySystem_BodovaHodnotaFaktura(ByVal ID As Integer) As Double
+        Get
+            Return Val(Hodnota(ID, "BonusovySystem_BodovaHodnotaFaktura") & "")
+        End Get
+        Set(ByVal Value As Double)
+            Nastavit(ID, "BonusovySystem_BodovaHodnotaFaktura", Value)
+        End Set
+    End Property
+
+    Public Shared Property BonusovySystem_BodovaHodnotaDobropis(ByVal ID As Integer) As Double
+        Get
+            Return Val(Hodnota(ID, "BonusovySystem_BodovaHodnotaDobropis") & "")
+        End Get
+        Set(ByVal Value As Double)
+            Nastavit(ID, "BonusovySystem_BodovaHodnotaDobropis", Value)
+        End Set
+    End Property
 End Class
 
 ''' <summary>Rozliseni kodu dodavatele, jak ho casti volaji primo z NETCore.Partneri.Dodavatel.</summary>
