@@ -372,3 +372,9 @@ CREATE TABLE GLOBAL_PriceAreas (
     Nazev nvarchar(100) NULL
 )
 GO
+
+-- Minimum and maximum stock of a stock card (SkladoveKarty.Karta).
+ALTER TABLE SKLAD_Karty ADD
+    MJ_Minimum float NULL,
+    MJ_Maximum float NULL
+GO

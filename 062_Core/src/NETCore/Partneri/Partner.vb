@@ -737,13 +737,10 @@ Public Class Partner
         End Get
     End Property
 
-    ''' <summary>Oblast partnera: tuzemsko, je-li jeho stat statem firmy (SettingForMenaKurz), jinak ostatni.</summary>
+    ''' <summary>Oblast partnera podle jeho statu (WorldRegions.Region).</summary>
     Public Shared ReadOnly Property Region(ByVal ID As Integer) As InterfaceDefinition.RALMETECCurrency.RegionInfo
         Get
-            Dim r As InterfaceDefinition.RALMETECCurrency.RegionInfo
-            r.IDRegion = If(IDStat(ID) = WorldRegions.Country.CountryID("CZ"), InterfaceDefinition.RALMETECCurrency.Regions.Tuzemsko, InterfaceDefinition.RALMETECCurrency.Regions.Other)
-            r.RegionName = r.IDRegion.ToString
-            Return r
+            Return WorldRegions.Region.Region(IDStat(ID))
         End Get
     End Property
 

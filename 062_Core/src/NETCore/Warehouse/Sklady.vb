@@ -13,5 +13,17 @@ Public Class Sklady
             Return Strediska.Stredisko.NazevZaznamu("SELECT Number, Name FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", "Name", ID, SCislem)
         End Get
     End Property
+    ''' <summary>Stredisko skladu (PROVOZOVNY_CIS_Sklady.ID_Stredisko); -1, kdyz neni.</summary>
+    Public Shared Function IDStredisko(ByVal IDSklad As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT ID_Stredisko FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDSklad)
+            Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
+            Return If(v > 0, v, -1)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
 End Class
 End Namespace

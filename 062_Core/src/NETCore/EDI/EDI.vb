@@ -1,0 +1,27 @@
+Namespace NETCore.EDI
+''' <summary>Volby automatu EDI (chovani pri chybe importu).</summary>
+Public Class EDIAutomaterUI
+
+    Public Shared Sub FillListOfErrorBehavior(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer)
+        Cbo.Items.Clear()
+        Cbo.Items.Add(0, Ixleza.Controls.TSaver.TranslateObject("Zastavit a oznámit chybu"))
+        Cbo.Items.Add(1, Ixleza.Controls.TSaver.TranslateObject("Přeskočit chybnou položku"))
+        Cbo.Items.Add(2, Ixleza.Controls.TSaver.TranslateObject("Přeskočit celý doklad"))
+        Cbo.Value = Selected
+    End Sub
+
+End Class
+
+''' <summary>On-line EDI sluzby dodavatelu (Dodavatel.EDISupplierWSType).</summary>
+Public Class EDIOnline
+    Public Enum EdiWSTypes
+        None = 0
+        Ixleza_Web2_ws = 1
+        aci_i6_ws = 2
+        motoprofil_ws = 3
+        polcar_ws = 4
+        gallenex = 5
+        geparts = 6
+    End Enum
+End Class
+End Namespace

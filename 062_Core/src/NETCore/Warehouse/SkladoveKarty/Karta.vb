@@ -1,0 +1,49 @@
+Namespace NETCore.Warehouse.SkladoveKarty
+''' <summary>
+''' Skladove karty (SKLAD_Karty): ID karty drzi Core.Shared.NETCore.Sklad.SkladoveKarty.Karta (038);
+''' tato trida pridava minimalni a maximalni stav karty.
+''' </summary>
+Public Class Karta
+    Inherits Global.Core.Shared.NETCore.Sklad.SkladoveKarty.Karta
+
+    Public Shared Property MinimumMJ(ByVal IDKarta As Integer) As Double
+        Get
+            Return Stav(IDKarta, "MJ_Minimum")
+        End Get
+        Set(ByVal Value As Double)
+            Nastavit(IDKarta, "MJ_Minimum", Value)
+        End Set
+    End Property
+
+    Public Shared Property MaximumMJ(ByVal IDKarta As Integer) As Double
+        Get
+            Return Stav(IDKarta, "MJ_Maximum")
+        End Get
+        Set(ByVal Value As Double)
+            Nastavit(IDKarta, "MJ_Maximum", Value)
+        End Set
+    End Property
+
+    Private Shared Function Stav(ByVal IDKarta As Integer, ByVal Sloupec As String) As Double
+        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SKLAD_Karty WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDKarta)
+            Return Val(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Private Shared Sub Nastavit(ByVal IDKarta As Integer, ByVal Sloupec As String, ByVal Value As Double)
+        Dim cm As New SqlCommand("UPDATE SKLAD_Karty SET " & Sloupec & "=@Value WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Value", Value)
+            cm.Parameters.AddWithValue("@ID", IDKarta)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+End Class
+End Namespace

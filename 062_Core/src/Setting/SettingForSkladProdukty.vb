@@ -1,0 +1,67 @@
+Namespace Setting
+''' <summary>
+''' Vychozi hodnoty karty produktu (radky Z_SYSTEM_GLOBAL_SETTING 200013001-200013003): sazba DPH,
+''' merna jednotka, prepis cen produktu skladem pri prepoctu ceniku.
+''' </summary>
+Public Class SettingForSkladProdukty
+
+    Private Shared Function Value(ByVal ID As Integer) As String
+        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@ID", ID)
+            Return Trim(Cmd.ExecuteScalar & "")
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
+
+    Public Shared ReadOnly Property KartaProduktuDPHSazba() As Integer
+        Get
+            Return CInt(Val(Value(200013001)))
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property KartaProduktuMerneJednotky() As Integer
+        Get
+            Return CInt(Val(Value(200013002)))
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property PrepisovatCenySkladem() As Boolean
+        Get
+            Return Val(Value(200013003)) = 1
+        End Get
+    End Property
+
+End Class
+
+''' <summary>
+''' Bonusovy program (radky Z_SYSTEM_GLOBAL_SETTING 200014001-200014002): hodnota bodu za fakturu
+''' a za dobropis.
+''' </summary>
+Public Class SettingForBonusovyProgram
+
+    Private Shared Function Value(ByVal ID As Integer) As Double
+        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@ID", ID)
+            Return Val(Cmd.ExecuteScalar & "")
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
+
+    Public Shared ReadOnly Property HodnotaBoduProFaktury() As Double
+        Get
+            Return Value(200014001)
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property HodnotaBoduProDobropis() As Double
+        Get
+            Return Value(200014002)
+        End Get
+    End Property
+
+End Class
+End Namespace
