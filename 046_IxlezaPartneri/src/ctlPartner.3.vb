@@ -379,7 +379,7 @@ Partial Public Class ctlPartner
                 Me.CboUcty.SelectedIndex = 0
             End If
         Catch ex As Exception
-            UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
 

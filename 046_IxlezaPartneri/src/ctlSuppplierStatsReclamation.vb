@@ -114,7 +114,7 @@ Public Class ctlSuppplierStatsReclamation
                 e.Result = Nothing
             End If
         Catch ex As Exception
-            ErrorHandler.HandleErr(ex, MethodInfo.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodInfo.GetCurrentMethod)
             e.Result = Nothing
         End Try
     End Sub
@@ -169,7 +169,7 @@ Public Class ctlSuppplierStatsReclamation
                 IChartProgress1.Hide()
             End If
         Catch ex As Exception
-            ErrorHandler.HandleErr(ex, MethodInfo.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodInfo.GetCurrentMethod)
             IChartProgress1.ShowNoData()
         Finally
             Panel1.Enabled = True

@@ -874,13 +874,13 @@ Public Class frmPartneri
         Dim Total As Integer = 0, Actual As Integer = 1
         ' The count and the ID list are separate queries, so Total can differ from the rows read
         ' if partners change in between. Rows with Je_Provozovna NULL are excluded from both.
-        Dim cmd As New SqlClient.SqlCommand("SELECT Count(ID) as Pocet FROM System_Kontakty  WHERE Je_Provozovna=0", Database.Connection)
+        Dim cmd As New SqlClient.SqlCommand("SELECT Count(ID) as Pocet FROM System_Kontakty  WHERE Je_Provozovna=0", Core.NETCore.Database.Connection)
         Total = Val(cmd.ExecuteScalar & "")
-        Database.Close(cmd)
+        Core.NETCore.Database.Close(cmd)
         ' With no partners the reader is never opened.
         If Total = 0 Then Exit Sub
 
-        cmd = New SqlClient.SqlCommand("SELECT ID FROM System_Kontakty WHERE Je_Provozovna=0", Database.Connection)
+        cmd = New SqlClient.SqlCommand("SELECT ID FROM System_Kontakty WHERE Je_Provozovna=0", Core.NETCore.Database.Connection)
         Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
         While dr.Read
             ' Actual starts at 1, so progress fires at rows 100, 200 and so on; with 250 partners
@@ -889,7 +889,7 @@ Public Class frmPartneri
             Core.NETCore.Partneri.Email.UpdatePartnerEmailContacts(Val(dr("ID") & ""))
             Actual += 1
         End While
-        Database.Close(dr, cmd)
+        Core.NETCore.Database.Close(dr, cmd)
 
         UserInterface.MainForm.GetNew.RaiseProgress()
     End Sub

@@ -450,6 +450,9 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub RefreshSort(ByVal RegroupRows As Boolean)
             ApplySort()
         End Sub
+        Public Overloads Function Add(key As String, descending As Boolean) As UltraGridColumn
+            Return Add(key, descending, False)
+        End Function
         Public Overloads Function Add(key As String, descending As Boolean, groupBy As Boolean) As UltraGridColumn
             If Not _band.Columns.Exists(key) Then _band.Columns.Add(New UltraGridColumn(key))
             Dim col = _band.Columns(key)
@@ -598,6 +601,10 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Public Sub New(key As String, index As Integer, ByVal b As Boolean)
             Me.New(key)
+        End Sub
+        Public Sub New(key As String, index As Integer, valueList As Object, sortIndex As Integer, sortIndicator As SortIndicator, hidden As Boolean)
+            Me.New(key)
+            Me.SortIndicator = sortIndicator
         End Sub
         Public Property Key As String
         Public Property Index As Integer

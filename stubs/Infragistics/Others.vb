@@ -612,6 +612,12 @@ Namespace Infragistics.Win.UltraWinListView
     Public Class UltraListViewSubItem
         Inherits ListViewItem.ListViewSubItem
         Public Property Appearance As New Appearance
+        Public Sub New()
+        End Sub
+        Public Sub New(value As Object, appearance As Appearance)
+            Me.Value = value
+            If appearance IsNot Nothing Then Me.Appearance = appearance
+        End Sub
         Public Property Value As Object
             Get
                 Return Text
@@ -683,6 +689,9 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub New(value As Object, subItems As Object())
             Me.New()
             Me.Value = value
+        End Sub
+        Public Sub New(value As Object, subItems As Object(), appearance As Appearance)
+            Me.New(value, subItems)
         End Sub
         ''' <summary>An item with its key; the key is also its text until Value is set.</summary>
         Public Sub New(key As String)

@@ -131,6 +131,17 @@ Namespace Infragistics.Win.UltraWinTree
             Me.CurrentValue = currentValue
         End Sub
         Public ReadOnly Property CurrentValue As Object
+        Public ReadOnly Property Column As UltraTreeNodeColumn
+            Get
+                Return Cell.Column
+            End Get
+        End Property
+        ''' <summary>The cell's editor: its Value is the value being entered.</summary>
+        Public ReadOnly Property Editor As Object
+            Get
+                Return Cell
+            End Get
+        End Property
     End Class
 
 End Namespace
@@ -228,4 +239,21 @@ Namespace Infragistics.Win.UltraWinGrid
         End Function
     End Class
 
+End Namespace
+
+Namespace Infragistics.Win.UltraWinToolbars
+    Public Enum DropDownArrowStyle
+        [Default] = 0 : None : Standard : Segmented : DropDownButton
+    End Enum
+End Namespace
+
+Namespace Infragistics.Win.UltraWinScrollBar
+    Public Enum ScrollBarViewStyle
+        [Default] = 0 : Standard : Office2007 : Office2010
+    End Enum
+    ''' <summary>Look of scroll bars: kept, the controls use the system's scroll bars.</summary>
+    Public Class ScrollBarLook
+        Public Property ViewStyle As ScrollBarViewStyle
+        Public Property Appearance As New Appearance
+    End Class
 End Namespace
