@@ -46,4 +46,5 @@ Public Enum SearchOptions
     EntryByWord = Contains
     Contained = Contains
     scoClearBeforeSearch = StartWith
+    [Equals] = Exact
 End Enum

@@ -39,5 +39,23 @@ Public Class UI
         Cbo.Value = Vybrany
     End Sub
 
+    ''' <summary>Druhy obdobi (den, tyden, mesic, ctvrtleti, pololeti, rok); s PrazdnaPolozka i -1.</summary>
+    Public Shared Sub FillListOfPeriodTypes(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Vybrany As Integer, ByVal PrazdnaPolozka As Boolean)
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(-1, "")
+        Dim nazvy() As String = {"Den", "Týden", "Měsíc", "Čtvrtletí", "Pololetí", "Rok"}
+        For i As Integer = 0 To nazvy.Length - 1
+            Cbo.Items.Add(i + 1, Ixleza.Controls.TSaver.TranslateObject(nazvy(i)))
+        Next
+        Cbo.Value = Vybrany
+    End Sub
+
+    ''' <summary>Obdobi fakturace (tyden az rok), jako FillListOfPeriodTypes.</summary>
+    Public Shared Sub FillListOfPeriodTypesInvoicing(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Vybrany As Integer, ByVal PrazdnaPolozka As Boolean)
+        FillListOfPeriodTypes(Cbo, Vybrany, PrazdnaPolozka)
+        Cbo.Items.RemoveAt(If(PrazdnaPolozka, 1, 0))
+        Cbo.Value = Vybrany
+    End Sub
+
 End Class
 End Namespace

@@ -12,5 +12,10 @@ Public Class ErrorHandler
     Public Overloads Shared Sub HandleErr(ByVal Ex As Exception, ByVal Method As System.Reflection.MethodBase, ByVal InterfaceType As Core.Login.Enums.InterfaceTypes)
         Core.[Shared].ErrorHandler.HandleErr(Ex, Method)
     End Sub
+    ''' <summary>Chyba bez udane metody: vypise se s metodou, ktera HandleErr volala.</summary>
+    Public Overloads Shared Sub HandleErr(ByVal Ex As Exception)
+        HandleErr(Ex, New System.Diagnostics.StackFrame(1).GetMethod())
+    End Sub
+
 End Class
 End Namespace

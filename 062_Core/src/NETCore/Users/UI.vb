@@ -56,5 +56,10 @@ Public Class UI
         End Try
     End Function
 
+    ''' <summary>Okno s vyberem uzivatele (v_UZIVATELE_Seznam); vraci jeho ID, nebo -1 pri zruseni.</summary>
+    Public Shared Function List() As Integer
+        Return PriceAreas.UI.Vyber(Ixleza.Controls.TSaver.TranslateObject("Uživatelé"), "SELECT ID, Uzivatel FROM v_UZIVATELE_Seznam ORDER BY Uzivatel", -1)
+    End Function
+
 End Class
 End Namespace
