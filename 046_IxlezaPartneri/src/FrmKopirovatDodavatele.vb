@@ -73,7 +73,7 @@ Public Class FrmKopirovatDodavatele
                 Database.Close(cmd_update)
                 ' Progress is raised before p1 is incremented, so three rows report positions 0, 1
                 ' and 2 against a total of 3.
-                MainForm.GetNew.RaiseProgress(p2, p1, Core.Translator.LocalizedString(358))
+                MainForm.GetNew.RaiseProgress(p2, p1, Translator.LocalizedString(358))
                 p1 += 1
             End While
             Database.Close(DR, cmd_delete)
@@ -120,7 +120,7 @@ Public Class FrmKopirovatDodavatele
                 cmd_update.ExecuteNonQuery()
                 Database.Close(cmd_update)
 
-                MainForm.GetNew.RaiseProgress(p2, p1, Core.Translator.LocalizedString(359))
+                MainForm.GetNew.RaiseProgress(p2, p1, Translator.LocalizedString(359))
                 p1 += 1
             End While
             Database.Close(DR, cmd_delete)
@@ -157,7 +157,7 @@ Public Class FrmKopirovatDodavatele
                 ' Only the source item's ID and the target supplier are passed. The copying itself
                 ' is done by Minicross.CopyItem.
                 Prevodniky.Minicross.CopyItem(CInt(DR.Item("ID")), Me.ID)
-                MainForm.GetNew.RaiseProgress(p2, p, Core.Translator.LocalizedString(360))
+                MainForm.GetNew.RaiseProgress(p2, p, Translator.LocalizedString(360))
                 p += 1
             End While
             Database.Close(DR, cmd_delete)
@@ -216,7 +216,7 @@ Public Class FrmKopirovatDodavatele
 
                     End If
                 End If
-                MainForm.GetNew.RaiseProgress(p2, p, Core.Translator.LocalizedString(361))
+                MainForm.GetNew.RaiseProgress(p2, p, Translator.LocalizedString(361))
                 p += 1
             End While
             Database.Close(DR, cmd_delete)
@@ -271,7 +271,7 @@ Public Class FrmKopirovatDodavatele
                 Application.DoEvents()
                 ' The completion message appears even if a step failed, because the copy methods
                 ' do not rethrow.
-                MsgboxTranslated(Core.Translator.LocalizedString(362), MsgBoxStyle.Information, Nothing, "")
+                MsgboxTranslated(Translator.LocalizedString(362), MsgBoxStyle.Information, Nothing, "")
         End Select
     End Sub
 
