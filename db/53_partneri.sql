@@ -378,3 +378,22 @@ ALTER TABLE SKLAD_Karty ADD
     MJ_Minimum float NULL,
     MJ_Maximum float NULL
 GO
+
+-- What a partner is sent with issued documents (VD_) and delivery notes (DL_).
+CREATE TABLE SYSTEM_KONTAKTY_Emailing (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDKontakt int NULL,
+    VD_SendPDF int NULL,
+    VD_SendIxlezaXML int NULL,
+    VD_SendItems int NULL,
+    VD_ItemsExportType int NULL,
+    VD_EmailRecipients nvarchar(500) NULL,
+    VD_SendApsi int NULL,
+    DL_SendPDF int NULL,
+    DL_SendIxlezaXML int NULL,
+    DL_SendItems int NULL,
+    DL_ItemsExportType int NULL,
+    DL_EmailRecipients nvarchar(500) NULL,
+    DL_SendApsi int NULL
+)
+GO
