@@ -395,7 +395,7 @@ Public Class AX_Kontakty_Telefony
 
             Case "SendMail"
                 msg = New EmailMessage(smtp, CStr(Grd.Selected.Rows(0).Cells("ObsahKontaktu").Value), "", "")
-                Email.GetInterface.ShowNewMessage(msg)
+                Communication.Email.Email.GetInterface.ShowNewMessage(msg)
 
             Case "SendSMS"
 

@@ -719,6 +719,19 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Event PropertyChanged As PropertyChangedEventHandler
 
         Friend ReadOnly DockAreas As New List(Of UltraToolbarsDockArea)
+        Private _visible As Boolean = True
+        ''' <summary>Shows or hides the dock areas that hold the manager's toolbars.</summary>
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value
+                For Each a In DockAreas
+                    a.Visible = value
+                Next
+            End Set
+        End Property
         Private _suspended As Boolean
 
         Public Sub New()
