@@ -280,6 +280,7 @@ CREATE TABLE SYSTEM_Kontakty_Cross (
     Prefix nvarchar(50) NULL,
     Is_True int NULL,
     UnitPerPackage float NULL,
+    BarCode nvarchar(100) NULL,
     IDUserCreated int NULL,
     DateCreated datetime NULL,
     IDUserUpdated int NULL,
@@ -395,5 +396,16 @@ CREATE TABLE SYSTEM_KONTAKTY_Emailing (
     DL_ItemsExportType int NULL,
     DL_EmailRecipients nvarchar(500) NULL,
     DL_SendApsi int NULL
+)
+GO
+
+-- A competitor's prices by its own code and brand (Konkurence.Cenik).
+CREATE TABLE SYSTEM_Kontakty_Konkurence_Cenik (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    Kod nvarchar(100) NULL,
+    Znacka nvarchar(100) NULL,
+    Cena float NULL,
+    Datum datetime NULL
 )
 GO
