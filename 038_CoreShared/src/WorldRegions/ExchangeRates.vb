@@ -32,6 +32,13 @@ Public Class ExchangeRates
         Agreement = 600
         InternalDocument = 700
         OtherDocuments = 800
+        ' Names the parts use for the same uses.
+        COMMON = _base
+        BasicCurrency = _base
+        Supplier = BuyPriceCalculation
+        GetPurchasePrice = BuyPriceCalculation
+        ProductPrice = SellPriceCalculation
+        Concurence_fromCurrency_ToForMat = ConcurencyPriceCalculation
     End Enum
 
     ''' <summary>

@@ -159,6 +159,7 @@ Public Class User
         SameUser = 36
         SameStredisko = 37
         OwnStredisko = 38
+        Admin = 0
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>
