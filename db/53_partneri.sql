@@ -111,6 +111,8 @@ ALTER TABLE SYSTEM_Kontakty ADD
     BonusovySystem_IndividualniHodnota int NULL,
     BonusovySystem_BodovaHodnotaFaktura float NULL,
     BonusovySystem_BodovaHodnotaDobropis float NULL,
+    BarCode_NeplatneZnaky_Pocatek int NULL,
+    BarCode_NeplatneZnaky_Konec int NULL,
     CenovaSkupina int NULL,
     ID_Area int NULL,
     Price_CustomerMode int NULL,

@@ -250,6 +250,27 @@ Public Class Dodavatel
             Nastavit(ID, "BonusovySystem_BodovaHodnotaDobropis", Value)
         End Set
     End Property
+    ''' <summary>Carove kody dodavatele: kolik znaku se na zacatku a na konci kodu nepouziva.</summary>
+    Public Class BarCodes
+        Public Shared Property NeplatneZnaky_Pocatek(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "BarCode_NeplatneZnaky_Pocatek") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "BarCode_NeplatneZnaky_Pocatek", Value)
+            End Set
+        End Property
+
+        Public Shared Property NeplatneZnaky_Konec(ByVal ID As Integer) As Integer
+            Get
+                Return CInt(Val(Hodnota(ID, "BarCode_NeplatneZnaky_Konec") & ""))
+            End Get
+            Set(ByVal Value As Integer)
+                Nastavit(ID, "BarCode_NeplatneZnaky_Konec", Value)
+            End Set
+        End Property
+    End Class
+
 End Class
 
 ''' <summary>Rozliseni kodu dodavatele, jak ho casti volaji primo z NETCore.Partneri.Dodavatel.</summary>
