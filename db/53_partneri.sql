@@ -197,6 +197,7 @@ GO
 CREATE TABLE UZIVATELE_Role (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Nazev nvarchar(100) NULL,
+    Popis nvarchar(255) NULL,
     HideSupplier int NULL,
     HideBuyPrice int NULL
 )
@@ -309,15 +310,15 @@ GO
 ALTER TABLE SKLAD_Produkty ADD Price_PevnaNakupni float NULL
 GO
 
--- Import sessions (ImportSessions: who imported which file, when, with what result).
+-- Import sessions (ImportSessions: who imported which file, when, with what result; frmPrehledImportu).
 CREATE TABLE IMPORT_Sessions (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Nazev nvarchar(255) NULL,
     Popis nvarchar(max) NULL,
     Soubor nvarchar(500) NULL,
     ID_Uzivatel int NULL,
-    Zacatek datetime NULL,
-    Konec datetime NULL,
+    DatumZahajeni datetime NULL,
+    DatumUkonceni datetime NULL,
     Vysledek nvarchar(max) NULL
 )
 GO

@@ -13,10 +13,11 @@ bash stubs/SqlServer/start.sh
 trap 'bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true' EXIT
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 set +e
-xvfb-run -a mono "$runner" bin/IxleZa.Tests.dll -noshadow -parallel none | tee /tmp/ixleza-tests.log
+log=$(mktemp)
+xvfb-run -a mono "$runner" bin/IxleZa.Tests.dll -noshadow -parallel none | tee "$log"
 rc=${PIPESTATUS[0]}
 set -e
-line=$(grep -E "Total: [0-9]+" /tmp/ixleza-tests.log | tail -1)
+line=$(grep -E "Total: [0-9]+" "$log" | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line")
 errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
 failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line")

@@ -848,7 +848,7 @@ Public Class IFormMainBar
     ''' <summary>
     ''' SortedList orders by key, so the OR chain follows key order, not the order of the Add calls.
     ''' </summary>
-    Private SearchColumnsText As SortedList(Of String, SearchColumn)
+    Private SearchColumnsText As New SortedList(Of String, SearchColumn)
     Private SearchColumnsDate As SortedList(Of String, SearchColumn)
     Private Class SearchColumn
         Public Property Key As String = ""
@@ -877,6 +877,11 @@ Public Class IFormMainBar
         LastCompleteYear = 14
         CurrentMonth = 20
         ThisYear = 21
+        ' Jmena rozsahu z designeru jinych verzi ovladace.
+        Today = LastDay
+        ThisWeek = LastWeek
+        StartMonth = CurrentMonth
+        CurrentYear = ThisYear
         ' Names the parts' designers store: no preset range (0), or the ranges above.
         None = 0
         srNone = 0
@@ -885,7 +890,6 @@ Public Class IFormMainBar
         DefaultValue = 0
         Manualni = 0
         OpenEnd = 0
-        Today = 1
         ThisDay = 1
         Day = 1
         IncludingToday = 1
@@ -896,7 +900,6 @@ Public Class IFormMainBar
         NextMonth = 3
         MonthBeginning = 20
         CurrenMonth = 20
-        CurrentYear = 21
         Ytd = 21
         markYear = 21
     End Enum

@@ -26,6 +26,14 @@ Public Enum SearchOptions
     ''' Full-text search: the stored value contains the entered value (the same as Contains)
     ''' </summary>
     Fulltext = Contains
+    ''' <summary>
+    ''' Names that designers of other versions of the bar write; they search as the bar's default,
+    ''' StartWith.
+    ''' </summary>
+    StartsFrom = StartWith
+    InHeader = StartWith
+    DateRange = StartWith
+    OptionsToolsFilter = StartWith
     ' Names the parts' designers store for their default search mode (StartWith, the first).
     [Default] = StartWith
     None = StartWith

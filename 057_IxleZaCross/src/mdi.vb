@@ -629,7 +629,7 @@ Module mdi
             rbl = Nothing
 
         Catch ex As Exception
-            UI.MsgboxTranslated(Err.Number & " " & Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Number & " " & Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Function
 
@@ -647,7 +647,7 @@ Module mdi
             rbl = Nothing
 
         Catch ex As Exception
-            UI.MsgboxTranslated(Err.Number & " " & Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Number & " " & Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
 

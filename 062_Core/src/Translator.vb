@@ -22,6 +22,20 @@ Public Class Translator
     End Sub
 
     ''' <summary>
+    ''' Vyraz T-SQL s nazvem posledni akce ukolu (NETCore.Project.Enums.TasktStates) podle hodnoty
+    ''' vyrazu Column, pojmenovany Alias.
+    ''' </summary>
+    Public Shared Function TSQLProjectItemStates(ByVal Column As String, ByVal [Alias] As String) As String
+        Return "CASE " & Column & " WHEN 1 THEN N'Nový' WHEN 2 THEN N'Požadavek' WHEN 3 THEN N'Platba potvrzena' " &
+               "WHEN 4 THEN N'Přislíbena podpora' WHEN 5 THEN N'Čeká na podporu' WHEN 6 THEN N'Schváleno' WHEN 7 THEN N'Změněno' ELSE N'' END as " & [Alias]
+    End Function
+
+    ''' <summary>Vyraz T-SQL s prekladem textoveho sloupce do jazyka aplikace; texty se drzi v jednom jazyce, takze je to sloupec sam.</summary>
+    Public Shared Function TSQLDynamic(ByVal Column As String) As String
+        Return Column
+    End Function
+
+    ''' <summary>
     ''' Text c. ID z tabulky prekladu (GLOBAL_LocalizedStrings) v jazyce aplikace; bez radku
     ''' ceske zneni, bez obou prazdny text.
     ''' </summary>
@@ -39,11 +53,6 @@ Public Class Translator
     ''' <summary>SQL vyraz: Ano/Ne podle hodnoty Vyraz (1 = Ano), pojmenovany Alias.</summary>
     Public Shared Function TSQLYesNo(ByVal Vyraz As String, ByVal [Alias] As String) As String
         Return "CASE WHEN " & Vyraz & "=1 THEN N'" & Ixleza.Controls.TSaver.TranslateObject("Ano") & "' ELSE N'" & Ixleza.Controls.TSaver.TranslateObject("Ne") & "' END AS [" & [Alias] & "]"
-    End Function
-
-    ''' <summary>SQL vyraz textoveho sloupce, ktery se zobrazuje v jazyce aplikace (texty ciselniku jsou ulozene cesky).</summary>
-    Public Shared Function TSQLDynamic(ByVal Sloupec As String) As String
-        Return Sloupec
     End Function
 
     ''' <summary>SQL vyraz: nazev formy uhrady (1 hotove, 2 prevodem) hodnoty Vyraz, pojmenovany Alias.</summary>

@@ -220,6 +220,12 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' <summary>Date editor on a DateTimePicker; Value is Nothing while no date is set.</summary>
     Public Class UltraDateTimeEditor
         Inherits DateTimePicker
+        Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
         Public Property BackColorInternal As Color
             Get
@@ -350,11 +356,6 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Class UltraComboEditor
         Inherits ComboBox
         Implements System.ComponentModel.ISupportInitialize
-        ''' <summary>Removes the items and the value.</summary>
-        Public Sub Clear()
-            Items.Clear()
-            Text = ""
-        End Sub
         ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
@@ -396,6 +397,12 @@ Namespace Infragistics.Win.UltraWinEditors
             End Set
         End Property
         Public Shadows ReadOnly Property Items As New ValueListItemsCollection
+        ''' <summary>Empties the editor: its items and its text.</summary>
+        Public Sub Clear()
+            Items.Clear()
+            Value = Nothing
+            Text = ""
+        End Sub
         Private _valueList As ValueList
         Public Property ValueList As ValueList
             Get

@@ -133,6 +133,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property FixedHeaderIndicator As FixedHeaderIndicator
         Public Property GroupByColumnsHidden As Object
         Public Property GroupByRowAppearance As New Appearance
+        Public Property SelectTypeGroupByRow As SelectType
         Public Property GroupByRowInitialExpansionState As GroupByRowInitialExpansionState
         Public Property GroupBySummaryDisplayStyle As GroupBySummaryDisplayStyle
         Public Property GroupBySummaryValueAppearance As New Appearance
@@ -366,6 +367,13 @@ Namespace Infragistics.Win.UltraWinGrid
             item.Layout = _layout
             item.Index = List.Count - 1
         End Sub
+        ''' <summary>Band 0 is there also before the grid is bound.</summary>
+        Default Public Overrides ReadOnly Property Item(indexOrKey As Object) As UltraGridBand
+            Get
+                If List.Count = 0 AndAlso TypeOf indexOrKey Is Integer AndAlso CInt(indexOrKey) = 0 Then Return EnsureRoot("")
+                Return MyBase.Item(indexOrKey)
+            End Get
+        End Property
         ''' <summary>The root band (the first one), made when there is none yet.</summary>
         Friend Function EnsureRoot(key As String) As UltraGridBand
             If List.Count > 0 Then Return List(0)
@@ -373,6 +381,12 @@ Namespace Infragistics.Win.UltraWinGrid
             Add(b)
             Return b
         End Function
+        ''' <summary>Makes a band of the parent grid this (child) grid's root band, keeping its index.</summary>
+        Friend Sub UseBand(b As UltraGridBand)
+            If List.Count > 0 AndAlso List(0) Is b Then Return
+            List.Clear()
+            List.Add(b)
+        End Sub
         ''' <summary>The band of a child relation, with the child table's columns, made when missing.</summary>
         Friend Sub EnsureChild(rel As DataRelation, parentIndex As Integer)
             Dim b As UltraGridBand
@@ -406,15 +420,18 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.Key = key : ParentIndex = parentIndex
             Columns = New ColumnsCollection(Me)
             SortedColumns = New SortedColumnsCollection(Me)
+            Groups = New UltraGridGroupsCollection(Me)
         End Sub
         Public Property Key As String
         Public Property Index As Integer
         Public ReadOnly Property ParentIndex As Integer
         Public Layout As UltraGridLayout
         Friend Bound As Boolean
-        ''' <summary>Column groups (group headers over columns): kept with their columns, shown as plain columns.</summary>
-        Public ReadOnly Property Groups As New GroupsCollection
         Public Property GroupHeaderLines As Integer = 1
+        ''' <summary>Fits the shown columns to their content.</summary>
+        Public Sub PerformAutoResizeColumns(sizeHiddenColumns As Boolean, type As PerformAutoSizeType)
+            If Layout IsNot Nothing AndAlso Index = 0 Then Layout.Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
+        End Sub
         Public ReadOnly Property Columns As ColumnsCollection
         Public ReadOnly Property Override As New UltraGridOverride
         Public Property UseRowLayout As Boolean
@@ -425,6 +442,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property CardView As Boolean
         Public Property Header As New BandHeader
         Public ReadOnly Property SortedColumns As SortedColumnsCollection
+        Public ReadOnly Property Groups As UltraGridGroupsCollection
         Public ReadOnly Property Summaries As New SummarySettingsCollection
         Public ReadOnly Property Layout2 As UltraGridLayout
             Get
@@ -461,6 +479,9 @@ Namespace Infragistics.Win.UltraWinGrid
             ApplySort()
             Return col
         End Function
+        Public Overloads Function Add(column As UltraGridColumn, descending As Boolean, groupBy As Boolean) As UltraGridColumn
+            Return Add(column.Key, descending, groupBy)
+        End Function
         Public Shadows Sub Clear()
             MyBase.Clear()
             ApplySort()
@@ -493,6 +514,12 @@ Namespace Infragistics.Win.UltraWinGrid
         Protected Overrides Sub OnRemoved(item As UltraGridColumn)
             If item.Shown IsNot Nothing AndAlso item.Shown.DataGridView IsNot Nothing AndAlso item.Shown.DataPropertyName = "" Then item.Shown.DataGridView.Columns.Remove(item.Shown)
         End Sub
+        ''' <summary>Removes the unbound columns.</summary>
+        Public Sub ClearUnbound()
+            For Each c In List.Where(Function(x) x.Unbound).ToList()
+                Remove(c)
+            Next
+        End Sub
         ''' <summary>Adds an unbound column.</summary>
         Public Overloads Function Add(key As String) As UltraGridColumn
             Return Add(key, key)
@@ -506,6 +533,7 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class ColumnHeader
+        Public Property Tag As Object
         Friend Column_ As UltraGridColumn
         Private _caption As String
         Public Property Caption As String
@@ -595,6 +623,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property DefaultCellValue As String
         Public Property LockedWidth As Boolean
         Public Property ProportionalResize As Boolean
+        ''' <summary>The control that edits the column's cells (kept; cells edit in the grid's own editor).</summary>
+        Public Property EditorComponent As Object
         Public Sub New(key As String)
             Me.Key = key
             Header = New ColumnHeader With {.Column_ = Me}
@@ -610,6 +640,13 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property Index As Integer
         Public Property Band As UltraGridBand
         Public ReadOnly Property Header As ColumnHeader
+        ''' <summary>The column group (band Groups) whose header stands over the column.</summary>
+        Public Property Group As UltraGridGroup
+        Public ReadOnly Property Layout As UltraGridLayout
+            Get
+                Return If(Band Is Nothing, Nothing, Band.Layout)
+            End Get
+        End Property
         Public ReadOnly Property RowLayoutColumnInfo As New RowLayoutColumnInfo
         Friend Shown As DataGridViewColumn
         Friend Unbound As Boolean
@@ -623,9 +660,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property MaskInput As String
         Public Property AutoSizeMode As ColumnAutoSizeMode
         Public Property SortIndicator As SortIndicator
-        ''' <summary>The editor control the designer hands the column; cells keep the grid's own editing.</summary>
-        Public Property EditorComponent As Object
-        Public Property Group As UltraGridGroup
         Public Property NullText As String = ""
         Public Property CellMultiLine As DefaultableBoolean
         Public Property CellButtonAppearance As New Appearance
@@ -877,6 +911,8 @@ Namespace Infragistics.Win.UltraWinGrid
 
     ''' <summary>A row of the grid, kept for one DataGridView row.</summary>
     Public Class UltraGridRow
+        ''' <summary>Whether the row hides its preview (description) area.</summary>
+        Public Property AutoPreviewHidden As Boolean = True
         Friend ReadOnly Grid As UltraGrid
         Friend ReadOnly Shown As DataGridViewRow
         Friend Sub New(grid As UltraGrid, shown As DataGridViewRow)
@@ -887,6 +923,13 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property Band As UltraGridBand
             Get
                 Return Grid.DisplayLayout.Bands(0)
+            End Get
+        End Property
+        ''' <summary>The bands below this row: asking for their rows shows this row's children in the
+        ''' child grid.</summary>
+        Public ReadOnly Property ChildBands As ChildBandsCollection
+            Get
+                Return New ChildBandsCollection(Me)
             End Get
         End Property
         Public ReadOnly Property Index As Integer
@@ -935,19 +978,35 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Shown.IsNewRow
             End Get
         End Property
+        Public ReadOnly Property IsFilteredOut As Boolean
+            Get
+                Return Not Shown.Visible
+            End Get
+        End Property
         Public ReadOnly Property IsActiveRow As Boolean
             Get
                 Return Grid.ActiveRow Is Me
             End Get
         End Property
+        Public Property Activated As Boolean
+            Get
+                Return IsActiveRow
+            End Get
+            Set(value As Boolean)
+                If value Then Grid.ActiveRow = Me
+            End Set
+        End Property
         Public ReadOnly Property ParentRow As UltraGridRow
             Get
-                Return Nothing
+                If Grid.ParentGrid Is Nothing Then Return Nothing
+                Return Grid.ParentGrid.ChildOf
             End Get
         End Property
         Public ReadOnly Property HasChild As Boolean
             Get
-                Return False
+                Dim drv = TryCast(ListObject, DataRowView)
+                If drv Is Nothing OrElse Grid.ChildGrid Is Nothing Then Return False
+                Return drv.Row.Table.ChildRelations.Cast(Of DataRelation).Any(Function(r) drv.Row.GetChildRows(r).Length > 0)
             End Get
         End Property
         Public Property Hidden As Boolean
@@ -973,7 +1032,17 @@ Namespace Infragistics.Win.UltraWinGrid
                 Shown.Selected = value
             End Set
         End Property
+        Private _expanded As Boolean
         Public Property Expanded As Boolean
+            Get
+                Return _expanded
+            End Get
+            Set(value As Boolean)
+                If value = _expanded Then Return
+                _expanded = value
+                Grid.RaiseRowExpansion(Me)
+            End Set
+        End Property
         Public Sub ExpandAll()
             Expanded = True
         End Sub
@@ -1059,6 +1128,17 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub New(grid As UltraGrid)
             _grid = grid
         End Sub
+        ''' <summary>Moves the row to the index: its data row is put back into the bound table there.</summary>
+        Public Sub Move(row As UltraGridRow, index As Integer)
+            Dim drv = TryCast(row.Shown.DataBoundItem, DataRowView)
+            If drv Is Nothing Then Return
+            Dim t = drv.Row.Table
+            Dim copy = t.NewRow()
+            copy.ItemArray = drv.Row.ItemArray
+            t.Rows.Remove(drv.Row)
+            t.Rows.InsertAt(copy, Math.Min(index, t.Rows.Count))
+            copy.AcceptChanges()
+        End Sub
         Private Function DataRows() As IEnumerable(Of UltraGridRow)
             Return _grid.BaseRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) _grid.RowOf(r))
         End Function
@@ -1074,6 +1154,8 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return _grid.BaseRows.Count - If(_grid.AllowUserToAddRows AndAlso _grid.BaseRows.Count > 0, 1, 0)
             End Get
         End Property
+        ''' <summary>The rows fixed at the top (pinned) of the rows.</summary>
+        Public ReadOnly Property FixedRows As New FixedRowsCollection
         Public ReadOnly Property VisibleRowCount As Integer
             Get
                 Return VisibleRows.Count
@@ -1130,7 +1212,8 @@ Namespace Infragistics.Win.UltraWinGrid
             _grid = grid
         End Sub
         Private Function Items() As List(Of UltraGridRow)
-            Dim l = _grid.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) r.Index).Select(Function(r) _grid.RowOf(r)).ToList
+            Dim g = If(_grid.SelectionInChild, _grid.ChildGrid, _grid)
+            Dim l = g.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) r.Index).Select(Function(r) g.RowOf(r)).ToList
             Return l
         End Function
         Default Public ReadOnly Property Item(index As Integer) As UltraGridRow
@@ -1145,6 +1228,7 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Public Sub Clear()
             _grid.ClearSelection()
+            If _grid.ChildGrid IsNot Nothing Then _grid.ChildGrid.ClearSelection()
         End Sub
         Public Sub Add(row As UltraGridRow)
             row.Selected = True
@@ -1160,7 +1244,7 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
         Public Function GetEnumerator() As RowEnumerator
-            Return New RowEnumerator(Items.ToList)
+            Return New RowEnumerator(Items)
         End Function
         Private Function GetEnumerator2() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
             Return GetEnumerator()
@@ -1213,8 +1297,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
 #Region "UI elements"
     Public Class UltraGridUIElement
-        Inherits UIElement
-        Public Property LastElementEntered As UIElement
+        Inherits ControlUIElementBase
         ''' <summary>The header or row element under the point of the grid.</summary>
         Public Overrides Function ElementFromPoint(p As Point) As UIElement
             Dim g = TryCast(Control, UltraGrid)
@@ -1258,6 +1341,12 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Public ReadOnly Property Row As UltraGridRow
         Public ReadOnly Property ReInitialize As Boolean
+    End Class
+    Public Class InitializeGroupByRowEventArgs : Inherits EventArgs
+        Public Sub New(row As UltraGridRow)
+            Me.Row = row
+        End Sub
+        Public ReadOnly Property Row As UltraGridRow
     End Class
     Public Class RowEventArgs : Inherits EventArgs
         Public Sub New(row As UltraGridRow)
@@ -1319,6 +1408,18 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Public ReadOnly Property Type As Type
     End Class
+    Public Class BeforeSelectChangeEventArgs : Inherits CancelEventArgs
+        Public Sub New(type As Type)
+            Me.Type = type
+        End Sub
+        Public ReadOnly Property Type As Type
+    End Class
+    Public Class RowScrollRegionEventArgs : Inherits EventArgs
+        Public Sub New(region As RowScrollRegion)
+            Me.RowScrollRegion = region
+        End Sub
+        Public ReadOnly Property RowScrollRegion As RowScrollRegion
+    End Class
 #End Region
 
     ''' <summary>
@@ -1329,9 +1430,9 @@ Namespace Infragistics.Win.UltraWinGrid
         Inherits DataGridView
 
         Public Event InitializeLayout As EventHandler(Of InitializeLayoutEventArgs)
-        ''' <summary>Rows are not grouped here, so no group-by row is initialized.</summary>
-        Public Event InitializeGroupByRow As EventHandler(Of InitializeGroupByRowEventArgs)
         Public Event InitializeRow As EventHandler(Of InitializeRowEventArgs)
+        ''' <summary>Raised for group rows; rows here are not grouped, so it is not raised.</summary>
+        Public Event InitializeGroupByRow As EventHandler(Of InitializeGroupByRowEventArgs)
         Public Event AfterRowActivate As EventHandler
         Public Event BeforeRowActivate As EventHandler(Of RowEventArgs)
         Public Event AfterCellActivate As EventHandler
@@ -1351,9 +1452,28 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event AfterRowUpdate As EventHandler(Of RowEventArgs)
         Public Event AfterSelectChange As EventHandler(Of AfterSelectChangeEventArgs)
         Public Event AfterSortChange As EventHandler
+        Public Event AfterRowExpanded As EventHandler(Of RowEventArgs)
+        Public Event AfterRowCollapsed As EventHandler(Of RowEventArgs)
         Public Event PropertyChanged As PropertyChangedEventHandler
+        Public Event BeforeCellActivate As EventHandler(Of CancelableCellEventArgs)
+        Public Event BeforeSelectChange As EventHandler(Of BeforeSelectChangeEventArgs)
+        Public Event AfterRowRegionScroll As EventHandler(Of RowScrollRegionEventArgs)
+        Public Event MouseEnterElement As EventHandler(Of UIElementEventArgs)
 
         Private ReadOnly _rowMap As New Dictionary(Of DataGridViewRow, UltraGridRow)
+        ''' <summary>
+        ''' Band 1 (the first child relation of the bound table) is shown in a grid below this one:
+        ''' it holds the child rows of one row (ChildOf, the current row), and its rows, events and
+        ''' selection stand for this grid's band 1 (ParentGrid is this grid).
+        ''' </summary>
+        Friend ChildGrid As UltraGrid
+        Friend ParentGrid As UltraGrid
+        Friend ChildOf As UltraGridRow
+        Private _childOfData As DataRow
+        Private _childRelation As DataRelation
+        ''' <summary>The selected rows are the child grid's (the last selection was made there).</summary>
+        Friend SelectionInChild As Boolean
+        Private _clearing As Boolean
         Private _binding As Boolean
         Private _lastActive As UltraGridRow
 
@@ -1387,6 +1507,21 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property TextRenderingMode As TextRenderingMode
         Public Property StyleSetName As String = ""
         Public Property StyleLibraryName As String = ""
+        Private _scrollRegion As RowScrollRegion
+        Public ReadOnly Property ActiveRowScrollRegion As RowScrollRegion
+            Get
+                If _scrollRegion Is Nothing Then _scrollRegion = New RowScrollRegion(Me)
+                Return _scrollRegion
+            End Get
+        End Property
+        Protected Overrides Sub OnScroll(e As ScrollEventArgs)
+            MyBase.OnScroll(e)
+            If e.ScrollOrientation = ScrollOrientation.VerticalScroll Then RaiseEvent AfterRowRegionScroll(Me, New RowScrollRegionEventArgs(ActiveRowScrollRegion))
+        End Sub
+
+        Friend Sub RaiseRowExpansion(row As UltraGridRow)
+            If row.Expanded Then RaiseEvent AfterRowExpanded(Me, New RowEventArgs(row)) Else RaiseEvent AfterRowCollapsed(Me, New RowEventArgs(row))
+        End Sub
 
         Friend Function RowOf(r As DataGridViewRow) As UltraGridRow
             Dim u As UltraGridRow = Nothing
@@ -1397,7 +1532,15 @@ Namespace Infragistics.Win.UltraWinGrid
             Return u
         End Function
         Friend Function ColumnOf(c As DataGridViewColumn) As UltraGridColumn
-            Return DisplayLayout.Bands(0).Columns.FirstOrDefault(Function(x) x.Shown Is c)
+            Dim Cols = DisplayLayout.Bands(0).Columns
+            Dim col = Cols.FirstOrDefault(Function(x) x.Shown Is c)
+            If col Is Nothing AndAlso c IsNot Nothing AndAlso c.DataPropertyName <> "" AndAlso Cols.Exists(c.DataPropertyName) Then
+                ' The grid made its columns anew (a child grid's list changed): the band's column takes the new one.
+                col = Cols(c.DataPropertyName)
+                col.Shown = c
+                col.Apply()
+            End If
+            Return col
         End Function
 
         ''' <summary>The view the grid shows, for sorting and filtering.</summary>
@@ -1406,7 +1549,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 Dim src = MyBase.DataSource
                 If TypeOf src Is DataTable Then Return CType(src, DataTable).DefaultView
                 If TypeOf src Is DataView Then Return CType(src, DataView)
-                If TypeOf src Is DataSet AndAlso MyBase.DataMember <> "" Then Return CType(src, DataSet).Tables(MyBase.DataMember).DefaultView
+                If TypeOf src Is DataSet AndAlso MyBase.DataMember <> "" AndAlso CType(src, DataSet).Tables.Contains(MyBase.DataMember) Then Return CType(src, DataSet).Tables(MyBase.DataMember).DefaultView
                 Return Nothing
             End Get
         End Property
@@ -1481,6 +1624,88 @@ Namespace Infragistics.Win.UltraWinGrid
             For Each r In Rows
                 RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, False))
             Next
+            BindChild(view)
+        End Sub
+
+        ''' <summary>Shows the first child relation of the bound table in the child grid below.</summary>
+        Private Sub BindChild(view As DataView)
+            If ParentGrid IsNot Nothing OrElse view Is Nothing OrElse view.Table.ChildRelations.Count = 0 Then Return
+            Dim rel = view.Table.ChildRelations(0)
+            If ChildGrid Is Nothing Then
+                ChildGrid = New UltraGrid With {.ParentGrid = Me, .Dock = DockStyle.Bottom, .Height = Math.Max(80, Height \ 2)}
+                ChildGrid.SelectionMode = SelectionMode : ChildGrid.MultiSelect = MultiSelect
+                Controls.Add(ChildGrid)
+                AddHandler ChildGrid.InitializeRow, Sub(s, e) RaiseEvent InitializeRow(Me, e)
+                AddHandler ChildGrid.CellChange, Sub(s, e) RaiseEvent CellChange(Me, e)
+                AddHandler ChildGrid.AfterCellUpdate, Sub(s, e) RaiseEvent AfterCellUpdate(Me, e)
+                AddHandler ChildGrid.AfterRowUpdate, Sub(s, e) RaiseEvent AfterRowUpdate(Me, e)
+                AddHandler ChildGrid.DoubleClickRow, Sub(s, e) RaiseEvent DoubleClickRow(Me, e)
+            End If
+            SelectionInChild = False
+            _childRelation = rel
+            ChildGrid.DisplayLayout.Bands.UseBand(DisplayLayout.Bands(rel.RelationName))
+            ChildOf = Nothing : _childOfData = Nothing
+            ShowChildRows(ActiveRow)
+        End Sub
+
+        ''' <summary>Shows the child rows of Row (none for Nothing) in the child grid.</summary>
+        Friend Sub ShowChildRows(Row As UltraGridRow)
+            If ChildGrid Is Nothing OrElse _childRelation Is Nothing Then Return
+            Dim drv = If(Row Is Nothing, Nothing, TryCast(Row.ListObject, DataRowView))
+            If drv Is Nothing Then
+                ' At binding (before the row is bound): the row of the current position.
+                Dim cm = TryCast(BindingContext?(MyBase.DataSource, MyBase.DataMember), CurrencyManager)
+                If cm IsNot Nothing AndAlso cm.Position >= 0 AndAlso cm.Position < cm.Count Then drv = TryCast(cm.Current, DataRowView)
+                ' Not positioned yet: the first row, which the grid makes current.
+                If drv Is Nothing AndAlso BoundView IsNot Nothing AndAlso BoundView.Count > 0 Then drv = BoundView(0)
+            End If
+            ' While the grid is bound anew, rows of the new list come before BindChild takes its relation.
+            If drv IsNot Nothing AndAlso drv.Row.Table IsNot _childRelation.ParentTable Then Return
+            ChildOf = Row
+            If drv IsNot Nothing AndAlso _childOfData Is drv.Row Then Return
+            _childOfData = If(drv Is Nothing, Nothing, drv.Row)
+            Dim v As New DataView(_childRelation.ChildTable, ChildFilter(drv), "", DataViewRowState.CurrentRows)
+            SelectionInChild = False
+            ChildGrid._clearing = True
+            Try
+                ChildGrid.SetDataBinding(v, "")
+                ChildGrid.ClearSelection()
+            Finally
+                ChildGrid._clearing = False
+            End Try
+        End Sub
+
+        ''' <summary>The filter of the child table's rows that belong to the parent row (none for Nothing).</summary>
+        Private Function ChildFilter(drv As DataRowView) As String
+            If drv Is Nothing Then Return "1=0"
+            Dim Parts As New List(Of String)
+            For i = 0 To _childRelation.ChildColumns.Length - 1
+                Dim v = drv.Row(_childRelation.ParentColumns(i))
+                Dim c = "[" & _childRelation.ChildColumns(i).ColumnName.Replace("]", "\]") & "]"
+                If IsDBNull(v) Then
+                    Parts.Add(c & " IS NULL")
+                ElseIf TypeOf v Is String OrElse TypeOf v Is Guid Then
+                    Parts.Add(c & " = '" & v.ToString.Replace("'", "''") & "'")
+                ElseIf TypeOf v Is Date Then
+                    Parts.Add(c & " = #" & CDate(v).ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "#")
+                Else
+                    Parts.Add(c & " = " & Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))
+                End If
+            Next
+            Return String.Join(" AND ", Parts)
+        End Function
+
+        ''' <summary>The child grid's selection changed: a selection there replaces this grid's.</summary>
+        Friend Sub ChildSelectionChanged()
+            If ChildGrid.SelectedRows.Count > 0 Then
+                SelectionInChild = True
+                _clearing = True
+                ClearSelection()
+                _clearing = False
+            ElseIf Not SelectionInChild Then
+                Return
+            End If
+            RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs(GetType(UltraGridRow)))
         End Sub
 
         ''' <summary>Raises InitializeRow again for a row (Refresh with FireInitializeRow).</summary>
@@ -1620,6 +1845,7 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)
             MyBase.OnCurrentCellChanged(e)
+            If ChildGrid IsNot Nothing AndAlso ActiveRow IsNot Nothing Then ShowChildRows(ActiveRow)
             Dim r = ActiveRow
             If r IsNot _lastActive Then
                 _lastActive = r
@@ -1629,6 +1855,14 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Protected Overrides Sub OnSelectionChanged(e As EventArgs)
             MyBase.OnSelectionChanged(e)
+            If _clearing Then Return
+            If ParentGrid IsNot Nothing Then ParentGrid.ChildSelectionChanged() : Return
+            If ChildGrid IsNot Nothing AndAlso SelectedRows.Count > 0 Then
+                SelectionInChild = False
+                ChildGrid._clearing = True
+                ChildGrid.ClearSelection()
+                ChildGrid._clearing = False
+            End If
             RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs(GetType(UltraGridRow)))
         End Sub
         Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)

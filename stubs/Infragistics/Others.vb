@@ -505,7 +505,7 @@ Namespace Infragistics.Win.UltraWinTree
             HideSelection = False
         End Sub
         Public Shadows ReadOnly Property Nodes As TreeNodesCollection
-        Public Property Override As NodeOverride = New NodeOverride
+        Public Property Override As New NodeOverride
         Public ReadOnly Property ColumnSettings As New UltraTreeColumnSettings
         Public ReadOnly Property ControlUIElement As New UIElement
         Public Property Appearance As New Appearance
@@ -592,6 +592,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property Format As String
         Public Property Tag As Object
         Public Property AutoSizeMode As ColumnAutoSizeMode
+        Public Property Sorting As Sorting
         Public Property HeaderAppearance As New Appearance
         Public Property SubItemAppearance As New Appearance
     End Class
@@ -603,6 +604,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property VisiblePositionInTilesView As Integer
         Public Sub New()
         End Sub
+        Public Property VisibleInDetailsView As DefaultableBoolean
         Public Sub New(key As String)
             Me.Key = key
             Me.Text = key
@@ -612,12 +614,6 @@ Namespace Infragistics.Win.UltraWinListView
     Public Class UltraListViewSubItem
         Inherits ListViewItem.ListViewSubItem
         Public Property Appearance As New Appearance
-        Public Sub New()
-        End Sub
-        Public Sub New(value As Object, appearance As Appearance)
-            Me.Value = value
-            If appearance IsNot Nothing Then Me.Appearance = appearance
-        End Sub
         Public Property Value As Object
             Get
                 Return Text
@@ -664,19 +660,21 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub New()
             SubItems = New SubItemsCollection(Me)
         End Sub
-        ''' <summary>Greyed: the item shows in the disabled colour.</summary>
-        Public Property Enabled As Boolean
-            Get
-                Return ForeColor <> SystemColors.GrayText
-            End Get
-            Set(value As Boolean)
-                ForeColor = If(value, SystemColors.WindowText, SystemColors.GrayText)
-            End Set
-        End Property
         Public Sub BringIntoView()
             EnsureVisible()
         End Sub
         Public Shadows ReadOnly Property SubItems As SubItemsCollection
+        Private _Enabled As Boolean = True
+        ''' <summary>A disabled item is shown grey.</summary>
+        Public Property Enabled As Boolean
+            Get
+                Return _Enabled
+            End Get
+            Set(value As Boolean)
+                _Enabled = value
+                ForeColor = If(value, SystemColors.WindowText, SystemColors.GrayText)
+            End Set
+        End Property
         ''' <summary>The item's check box (Checked of the ListViewItem).</summary>
         Public Property CheckState As CheckState
             Get
@@ -864,10 +862,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Event ItemActivated As EventHandler(Of ItemActivatedEventArgs)
         Public Event ItemCheckStateChanging As EventHandler(Of ItemCheckStateChangingEventArgs)
         Public Event ItemCheckStateChanged As EventHandler(Of ItemCheckStateChangedEventArgs)
-        Protected Overrides Sub OnItemChecked(e As ItemCheckedEventArgs)
-            MyBase.OnItemChecked(e)
-            RaiseEvent ItemCheckStateChanged(Me, New ItemCheckStateChangedEventArgs(TryCast(e.Item, UltraListViewItem)))
-        End Sub
+        Public Event ItemActivating As EventHandler(Of ItemActivatingEventArgs)
         Public Sub New()
             Items = New ItemsCollection(MyBase.Items)
             SelectedItems = New SelectedItemsCollection(MyBase.SelectedItems)
@@ -896,6 +891,21 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property UseOsThemes As DefaultableBoolean
         Public Property TextRenderingMode As TextRenderingMode
         Public Property DrawFilter As IUIElementDrawFilter
+        Private _updating As Integer
+        ''' <summary>True between BeginUpdate and EndUpdate.</summary>
+        Public ReadOnly Property IsUpdating As Boolean
+            Get
+                Return _updating > 0
+            End Get
+        End Property
+        Public Shadows Sub BeginUpdate()
+            _updating += 1
+            MyBase.BeginUpdate()
+        End Sub
+        Public Shadows Sub EndUpdate()
+            If _updating > 0 Then _updating -= 1
+            MyBase.EndUpdate()
+        End Sub
         Public Property MainColumnText As String
         Public Property GroupHeaderMargins As New Margins
         Public Property GroupAppearance As New Appearance
@@ -951,11 +961,20 @@ Namespace Infragistics.Win.UltraWinListView
             If a.Cancel Then e.NewValue = e.CurrentValue
             MyBase.OnItemCheck(e)
         End Sub
+        Protected Overrides Sub OnItemChecked(e As ItemCheckedEventArgs)
+            MyBase.OnItemChecked(e)
+            RaiseEvent ItemCheckStateChanged(Me, New ItemCheckStateChangedEventArgs(CType(e.Item, UltraListViewItem)))
+        End Sub
         Protected Overrides Sub OnDoubleClick(e As EventArgs)
             MyBase.OnDoubleClick(e)
             If ActiveItem IsNot Nothing Then RaiseEvent ItemDoubleClick(Me, New ItemDoubleClickEventArgs(ActiveItem))
         End Sub
         Protected Overrides Sub OnItemActivate(e As EventArgs)
+            If ActiveItem IsNot Nothing Then
+                Dim a As New ItemActivatingEventArgs(ActiveItem)
+                RaiseEvent ItemActivating(Me, a)
+                If a.Cancel Then Return
+            End If
             MyBase.OnItemActivate(e)
             If ActiveItem IsNot Nothing Then RaiseEvent ItemActivated(Me, New ItemActivatedEventArgs(ActiveItem))
         End Sub
@@ -976,6 +995,39 @@ Namespace Infragistics.Win.UltraWinProgressBar
         Public Property ShowInTaskbar As Boolean
         Public Property Text2 As String
         Public Shadows Property BorderStyle As UIElementBorderStyle
+        ''' <summary>Every style draws as the Windows Forms continuous bar.</summary>
+        Public Shadows Property Style As ProgressBarStyle
+        ' The range may go below zero (Windows Forms' bar may not): the bar below shows it shifted.
+        Private _Minimum As Integer = 0, _Maximum As Integer = 100, _Value As Integer = 0
+        Public Shadows Property Minimum As Integer
+            Get
+                Return _Minimum
+            End Get
+            Set(value As Integer)
+                _Minimum = value : ShowRange()
+            End Set
+        End Property
+        Public Shadows Property Maximum As Integer
+            Get
+                Return _Maximum
+            End Get
+            Set(value As Integer)
+                _Maximum = value : ShowRange()
+            End Set
+        End Property
+        Public Shadows Property Value As Integer
+            Get
+                Return _Value
+            End Get
+            Set(value As Integer)
+                _Value = value : ShowRange()
+            End Set
+        End Property
+        Private Sub ShowRange()
+            MyBase.Minimum = 0
+            MyBase.Maximum = Math.Max(0, _Maximum - _Minimum)
+            MyBase.Value = Math.Min(MyBase.Maximum, Math.Max(0, _Value - _Minimum))
+        End Sub
     End Class
 End Namespace
 

@@ -55,6 +55,9 @@ Namespace Infragistics.Win.UltraWinToolbars
     Public Enum PropertyIds
         DockWithinContainer = 1 : Tools : Toolbars : Caption : Visible : Enabled : Checked : Value
     End Enum
+    Public Enum StateButtonToolbarDisplayStyle
+        [Default] = 0 : Glyph : Inherit
+    End Enum
     Public Enum StateButtonMenuDisplayStyle
         [Default] = 0 : DisplayCheckmark : DisplayToolImage
         Inherit
@@ -246,6 +249,19 @@ Namespace Infragistics.Win.UltraWinToolbars
         End Sub
     End Class
 
+    Public Enum DropDownArrowStyle
+        [Default] = 0 : Standard : Segmented : None : DropDownButton
+    End Enum
+    ''' <summary>A tool that drops down a control of the form (ControlName).</summary>
+    Public Class PopupControlContainerTool
+        Inherits ToolBase
+        Public Sub New(key As String)
+            MyBase.New(key)
+        End Sub
+        Public Property ControlName As String
+        Public Property DropDownArrowStyle As DropDownArrowStyle
+    End Class
+
     Public Class LabelTool
         Inherits ToolBase
         Public Sub New(key As String)
@@ -268,6 +284,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Private _checked As Boolean
         Private _set As OptionSet
         Public Property MenuDisplayStyle As StateButtonMenuDisplayStyle
+        Public Property ToolbarDisplayStyle As StateButtonToolbarDisplayStyle
         Public Property OptionSet As OptionSet
             Get
                 Return CType(Root, StateButtonTool)._set
@@ -348,13 +365,13 @@ Namespace Infragistics.Win.UltraWinToolbars
         End Function
     End Class
     Public Class PopupMenuSettings
+        Public Property IsSideStripVisible As DefaultableBoolean
+        Public Property SideStripWidth As Integer
         Public Property Appearance As New Appearance
         Public Property ToolAppearance As New Appearance
         Public Property SideStripAppearance As New Appearance
         Public Property SideStripText As String
-        Public Property IsSideStripVisible As DefaultableBoolean
         Public Property SideStripImagePadding As Integer
-        Public Property SideStripWidth As Integer
     End Class
 
     Public Class ComboBoxTool
@@ -467,6 +484,10 @@ Namespace Infragistics.Win.UltraWinToolbars
     Public Class OptionSet
         Public Sub New(allowAllUp As Boolean, key As String)
             Me.AllowAllUp = allowAllUp : Me.Key = key
+        End Sub
+        ''' <summary>An option set with its key, whose buttons cannot all be up.</summary>
+        Public Sub New(key As String)
+            Me.New(False, key)
         End Sub
         Public Property AllowAllUp As Boolean
         Public ReadOnly Property Key As String
@@ -653,11 +674,11 @@ Namespace Infragistics.Win.UltraWinToolbars
 #End Region
 
 #Region "Event args"
-    Public Class ToolClickEventArgs : Inherits EventArgs
+    Public Class ToolClickEventArgs : Inherits ToolEventArgs
         Public Sub New(tool As ToolBase, listToolItem As Object)
-            Me.Tool = tool : Me.ListToolItem = listToolItem
+            MyBase.New(tool)
+            Me.ListToolItem = listToolItem
         End Sub
-        Public ReadOnly Property Tool As ToolBase
         Public ReadOnly Property ListToolItem As Object
     End Class
     Public Class ToolEventArgs : Inherits EventArgs
@@ -708,6 +729,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Property Enabled As Boolean = True
         Public Property FormDisplayStyle As FormDisplayStyle
         Public Property ShowToolTips As Boolean = True
+        Public ReadOnly Property Ribbon As New Ribbon
 
         Public Event ToolClick As EventHandler(Of ToolClickEventArgs)
         Public Event BeforeToolActivate As EventHandler(Of CancelableToolEventArgs)
@@ -717,6 +739,9 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Event AfterToolCloseup As EventHandler(Of ToolDropdownEventArgs)
         Public Event ToolbarModified As EventHandler(Of ToolbarModifiedEventArgs)
         Public Event PropertyChanged As PropertyChangedEventHandler
+        Public Event ToolKeyPress As EventHandler(Of ToolKeyPressEventArgs)
+        Public Event MouseEnterElement As EventHandler(Of UIElementEventArgs)
+        Public Event MouseLeaveElement As EventHandler(Of UIElementEventArgs)
 
         Friend ReadOnly DockAreas As New List(Of UltraToolbarsDockArea)
         Private _visible As Boolean = True

@@ -1,21 +1,5 @@
 ' Stand-in for Infragistics (Infragistics.Win): event arguments of the tree's cells (trees with
-' column sets), the list view's check-state change and the grid's group-by rows.
-
-Namespace Infragistics.Win
-
-    Public Enum BackHatchStyle
-        [Default] = 0 : None : Horizontal : Vertical : Cross : DiagonalCross
-    End Enum
-
-End Namespace
-
-Namespace Infragistics.Win.Misc
-
-    Public Enum SplitButtonDisplayStyle
-        [Default] = 0 : Normal : DropDownButtonOnly : DropDownOnly
-    End Enum
-
-End Namespace
+' column sets); grid group-by box and load styles, column scroll regions; scroll bar view styles.
 
 Namespace Infragistics.Win.UltraWinTree
 
@@ -146,62 +130,7 @@ Namespace Infragistics.Win.UltraWinTree
 
 End Namespace
 
-Namespace Infragistics.Win.UltraWinListView
-
-    Public Enum Sorting
-        [Default] = 0 : None : Ascending : Descending
-    End Enum
-
-    Public Class ItemCheckStateChangedEventArgs : Inherits EventArgs
-        Public Sub New(item As UltraListViewItem)
-            Me.Item = item
-        End Sub
-        Public ReadOnly Property Item As UltraListViewItem
-    End Class
-
-End Namespace
-
 Namespace Infragistics.Win.UltraWinGrid
-
-    Public Class InitializeGroupByRowEventArgs : Inherits EventArgs
-        Public Sub New(row As UltraGridRow)
-            Me.Row = row
-        End Sub
-        Public ReadOnly Property Row As UltraGridRow
-    End Class
-
-End Namespace
-
-Namespace Infragistics.Win.UltraWinGrid
-
-    ''' <summary>Walks a copy of the selected rows, so rows may be deleted while walking.</summary>
-    Public Class RowEnumerator
-        Implements IEnumerator(Of UltraGridRow)
-        Private ReadOnly _rows As List(Of UltraGridRow)
-        Private _i As Integer = -1
-        Public Sub New(rows As List(Of UltraGridRow))
-            _rows = rows
-        End Sub
-        Public ReadOnly Property Current As UltraGridRow Implements IEnumerator(Of UltraGridRow).Current
-            Get
-                Return _rows(_i)
-            End Get
-        End Property
-        Private ReadOnly Property Current1 As Object Implements IEnumerator.Current
-            Get
-                Return Current
-            End Get
-        End Property
-        Public Function MoveNext() As Boolean Implements IEnumerator.MoveNext
-            _i += 1
-            Return _i < _rows.Count
-        End Function
-        Public Sub Reset() Implements IEnumerator.Reset
-            _i = -1
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-        End Sub
-    End Class
 
     Public Enum GroupByBoxStyle
         [Default] = 0 : Full : Compact
@@ -218,42 +147,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property Width As Integer
     End Class
 
-    ''' <summary>A group of columns under one header.</summary>
-    Public Class UltraGridGroup
-        Public Property Key As String = ""
-        Public Property Header As New BandHeader
-        Public Property Hidden As Boolean
-        Public Property Width As Integer
-    End Class
-
-    Public Class GroupsCollection
-        Inherits KeyedItems(Of UltraGridGroup)
-        Public Overloads Function Add(key As String) As UltraGridGroup
-            Return Add(key, key)
-        End Function
-        Public Overloads Function Add(key As String, caption As String) As UltraGridGroup
-            Dim g As New UltraGridGroup With {.Key = key}
-            g.Header.Caption = caption
-            MyBase.Add(g)
-            Return g
-        End Function
-    End Class
-
-End Namespace
-
-Namespace Infragistics.Win.UltraWinToolbars
-    Public Enum DropDownArrowStyle
-        [Default] = 0 : None : Standard : Segmented : DropDownButton
-    End Enum
 End Namespace
 
 Namespace Infragistics.Win.UltraWinScrollBar
     Public Enum ScrollBarViewStyle
         [Default] = 0 : Standard : Office2007 : Office2010
     End Enum
-    ''' <summary>Look of scroll bars: kept, the controls use the system's scroll bars.</summary>
-    Public Class ScrollBarLook
-        Public Property ViewStyle As ScrollBarViewStyle
-        Public Property Appearance As New Appearance
-    End Class
 End Namespace

@@ -5,10 +5,13 @@ Namespace Enums
     Public Enum OpenModeList
         _New = 1
         _Edit = 2
+        ' Names that the parts use for the same modes.
+        [New] = _New
+        Insert_New_Row = _New
+        Update = _Edit
         ' Names the parts' forms use for the same two modes.
         Add = 1
         AddMode = 1
-        [NEW] = 1
         NewDoc = 1
         SaveNew = 1
         EditNew = 1
@@ -17,7 +20,6 @@ Namespace Enums
         Vkladani_dokladu = 1
         Edit = 2
         EditMode = 2
-        UPDATE = 2
         acEdit = 2
         editovat_zaznam = 2
         pouzePreferovat = 2

@@ -1,61 +1,71 @@
 ''' <summary>
-''' Popisek s tlacitkem pod nim (svisle): LabelText vysvetluje, ButtonText je na tlacitku,
-''' stisk vyvola OnButtonclick.
+''' Popisek (LabelText) nad tlacitkem (ButtonText); klepnuti na tlacitko vyvola OnButtonclick.
+''' ColorScheme barvi pozadi podle vyznamu (Negative cervene, Info modre, White bile).
 ''' </summary>
 Public Class DescButtonVertical
-    Inherits System.Windows.Forms.UserControl
+    Inherits UserControl
 
     Public Enum ColorSchemes
-        Office2007Blue
-        Office2007Green
-        Office2007Silver
+        White = 0
+        Info = 1
+        Negative = 2
+        ' Schema z navrhare 046 (frmSlevy).
+        Office2007Green = 3
     End Enum
 
     Public Event OnButtonclick()
 
-    Private Lbl As New Label
-    Private WithEvents Btn As New Button
+    Private ReadOnly iLabel As New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleLeft}
+    Private ReadOnly iButton As New Button With {.Dock = DockStyle.Bottom, .Height = 42}
+    Private iScheme As ColorSchemes = ColorSchemes.White
 
     Public Sub New()
-        MyBase.New()
-        Btn.Dock = DockStyle.Bottom
-        Lbl.Dock = DockStyle.Fill
-        Me.Controls.Add(Lbl)
-        Me.Controls.Add(Btn)
+        Controls.Add(iLabel)
+        Controls.Add(iButton)
+        AddHandler iButton.Click, Sub() RaiseEvent OnButtonclick()
     End Sub
 
-    Public Property ColorScheme As ColorSchemes = ColorSchemes.Office2007Blue
-    Public Property TextLabelAppearance As Infragistics.Win.Appearance
-
-    Public Property ButtonHeight As Integer
+    Public Property LabelText As String
         Get
-            Return Btn.Height
+            Return iLabel.Text
         End Get
-        Set(ByVal value As Integer)
-            Btn.Height = value
+        Set(value As String)
+            iLabel.Text = value
         End Set
     End Property
 
     Public Property ButtonText As String
         Get
-            Return Btn.Text
+            Return iButton.Text
         End Get
-        Set(ByVal value As String)
-            Btn.Text = value
+        Set(value As String)
+            iButton.Text = value
         End Set
     End Property
 
-    Public Property LabelText As String
+    Public Property ButtonHeight As Integer
         Get
-            Return Lbl.Text
+            Return iButton.Height
         End Get
-        Set(ByVal value As String)
-            Lbl.Text = value
+        Set(value As Integer)
+            iButton.Height = value
         End Set
     End Property
 
-    Private Sub Btn_Click(sender As Object, e As EventArgs) Handles Btn.Click
-        RaiseEvent OnButtonclick()
-    End Sub
+    Public Property TextLabelAppearance As Infragistics.Win.Appearance
+
+    Public Property ColorScheme As ColorSchemes
+        Get
+            Return iScheme
+        End Get
+        Set(value As ColorSchemes)
+            iScheme = value
+            Select Case value
+                Case ColorSchemes.Negative : BackColor = Color.MistyRose
+                Case ColorSchemes.Info : BackColor = Color.AliceBlue
+                Case Else : BackColor = Color.White
+            End Select
+        End Set
+    End Property
 
 End Class

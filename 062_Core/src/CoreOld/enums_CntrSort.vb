@@ -1,44 +1,47 @@
 Partial Public Class CoreOld
     ''' <summary>
-    ''' Podle ceho se radi polozky ciselniku v seznamu (Ciselnik.FillList); None = poradi
-    ''' ciselniku (SortIndex). Ostatni jmena jsou synonyma, jak je casti pisou.
+    ''' (Cisla podle volajicich: CType(-1, ...) je bez razeni, CType(1, ...) vzestupne.)
+    ''' Podle ceho Ciselnik.FillList radi polozky: None a NotSet poradim polozek v ciselniku
+    ''' (SortIndex), Default zobrazovanym textem, ByCode kodem (Val_2).
     ''' </summary>
     Public Enum enums_CntrSortType
-        None = 0
+        None = -1
         NotSet = 0
-        [Default] = 0
-        _NA = 0
-        cstNone = 0
-        cn_None = 0
-        cst_None = 0
-        cnt_SortNone = 0
-        stNone = 0
-        NoSort = 0
-        NoneType = 0
-        ZadnyTyp = 0
-        Auto = 0
-        ''' <summary>Podle zobrazovaneho sloupce.</summary>
-        Text = 1
-        cnts_Name = 1
-        csstName = 1
-        ''' <summary>Podle ID polozky.</summary>
+        [Default] = 1
         ByCode = 2
-        Key = 2
+        ' Jmena, ktera casti pouzivaji pro tytez hodnoty.
+        stNone = None
+        stText = [Default]
+        Text = [Default]
+        _NA = None
+        cstNone = None
+        cn_None = None
+        cst_None = None
+        cnt_SortNone = None
+        NoSort = None
+        NoneType = None
+        ZadnyTyp = None
+        Auto = None
+        cnts_Name = [Default]
+        csstName = [Default]
+        Key = ByCode
     End Enum
 
+    ''' <summary>Smer razeni polozek v Ciselnik.FillList.</summary>
     Public Enum enums_CntrSortOrder
-        Ascending = 0
-        ASC = 0
-        csoAscending = 0
-        AToZ = 0
-        Vzestupne = 0
-        cn_Asc = 0
-        cnso_Ascending = 0
-        cnt_SortAscending = 0
-        cso_Ascending = 0
-        soAscending = 0
-        ssByName = 0
-        Descending = 1
-        sort_desc = 1
+        Ascending = 1
+        Descending = 2
+        soAscending = Ascending
+        soDescending = Descending
+        ASC = Ascending
+        csoAscending = Ascending
+        AToZ = Ascending
+        Vzestupne = Ascending
+        cn_Asc = Ascending
+        cnso_Ascending = Ascending
+        cnt_SortAscending = Ascending
+        cso_Ascending = Ascending
+        ssByName = Ascending
+        sort_desc = Descending
     End Enum
 End Class

@@ -1,8 +1,23 @@
+Imports System.Globalization
+Imports System.Text
+
 Namespace Utils
 ''' <summary>
 ''' Textove pomucky.
 ''' </summary>
 Public Class UtilsString
+
+    ''' <summary>
+    ''' Text pro hledani a porovnani: bez diakritiky, jen pismena a cislice (mezery, pomlcky,
+    ''' lomitka a jine znaky vypadnou). Nothing vraci prazdny text.
+    ''' </summary>
+    Public Shared Function Normalize(ByVal Text As String) As String
+        Dim sb As New StringBuilder
+        For Each c As Char In (Text & "").Normalize(NormalizationForm.FormD)
+            If Char.IsLetterOrDigit(c) AndAlso CharUnicodeInfo.GetUnicodeCategory(c) <> UnicodeCategory.NonSpacingMark Then sb.Append(c)
+        Next
+        Return sb.ToString
+    End Function
 
     ''' <summary>
     ''' Vrati jen cislice z textu ("CZ 123 45" -> "12345"); s AllowDecimal zustanou i desetinne
@@ -14,11 +29,6 @@ Public Class UtilsString
             If Char.IsDigit(c) OrElse (AllowDecimal AndAlso (c = ","c OrElse c = "."c)) Then sb.Append(c)
         Next
         Return sb.ToString
-    End Function
-
-    ''' <summary>Text bez mezer a pomlcek (napr. cislo uctu "123 456-789" -> "123456789").</summary>
-    Public Shared Function Normalize(ByVal Text As String) As String
-        Return (If(Text, "")).Replace(" ", "").Replace("-", "").Trim
     End Function
 
     ''' <summary>True, kdyz je text platna e-mailova adresa (jedna nebo vice oddelenych strednikem).</summary>

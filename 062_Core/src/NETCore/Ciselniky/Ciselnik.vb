@@ -1,24 +1,35 @@
 Namespace NETCore.Ciselniky
 ''' <summary>
-''' Polozky ciselniku (a_Ciselnik): GetItem drzi Core.Shared.Ciselniky.Ciselnik (038); tato trida
-''' pridava plneni seznamu a hledani polozky.
+''' Polozky ciselniku (a_Ciselnik podle CiselnikID) v combo boxech. GetItem drzi
+''' Core.Shared.Ciselniky.Ciselnik (038); tato trida ji dedi.
 ''' </summary>
 Public Class Ciselnik
-    Inherits Global.Core.Shared.Ciselniky.Ciselnik
+    Inherits Core.[Shared].Ciselniky.Ciselnik
+
+    ''' <summary>Sloupce polozky ciselniku (Val_1 nazev, Val_2 zkratka).</summary>
+    Public Enum Upper
+        Nazev = 1
+        Zkratka = 2
+    End Enum
 
     ''' <summary>
-    ''' Naplni Cbo polozkami ciselniku IDCiselnik (text ze sloupce Val_Sloupec) a vybere IDSelected;
-    ''' s PrazdnaPolozka je prvni polozka -1 s textem TextPrazdne.
+    ''' Naplni combo polozkami ciselniku IDCiselnik (hodnota ID, text Val_Sloupec) a vybere
+    ''' IDVybrana. S PrazdnaPolozka je na zacatku polozka -1 s textem TextPrazdne.
     ''' </summary>
-    Public Shared Sub FillList(ByVal IDCiselnik As Integer, ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Sloupec As Integer, Optional ByVal IDSelected As Integer = -1, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal TextPrazdne As String = "", Optional ByVal SortType As CoreOld.enums_CntrSortType = CoreOld.enums_CntrSortType.None, Optional ByVal SortOrder As CoreOld.enums_CntrSortOrder = CoreOld.enums_CntrSortOrder.Ascending)
+    Public Shared Sub FillList(ByVal IDCiselnik As Integer, ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, Optional ByVal Sloupec As Integer = 1, Optional ByVal IDVybrana As Integer = -1, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal TextPrazdne As String = "", Optional ByVal Razeni As CoreOld.enums_CntrSortType = CoreOld.enums_CntrSortType.None, Optional ByVal Smer As CoreOld.enums_CntrSortOrder = CoreOld.enums_CntrSortOrder.Ascending)
+        Dim Poradi As String
+        Select Case Razeni
+            Case CoreOld.enums_CntrSortType.Default : Poradi = "Val_" & Sloupec
+            Case CoreOld.enums_CntrSortType.ByCode : Poradi = "Val_2"
+            Case Else : Poradi = "isnull(SortIndex,0)"
+        End Select
+        If Smer = CoreOld.enums_CntrSortOrder.Descending Then Poradi &= " DESC"
         Cbo.Items.Clear()
         If PrazdnaPolozka Then Cbo.Items.Add(-1, TextPrazdne)
-        Dim sloupecText As String = "Val_" & Math.Max(1, Math.Min(8, Sloupec))
-        Dim razeni As String = If(SortType = CoreOld.enums_CntrSortType.Text, sloupecText, If(SortType = CoreOld.enums_CntrSortType.ByCode, "ID", "isnull(SortIndex,0), " & sloupecText)) & If(SortOrder = CoreOld.enums_CntrSortOrder.Descending, " DESC", "")
-        Dim cm As New SqlCommand("SELECT ID, " & sloupecText & " AS Text FROM a_Ciselnik WHERE CiselnikID=@Ciselnik ORDER BY " & razeni, Database.Connection)
+        Dim cm As New SqlCommand("SELECT ID, Val_" & CInt(Sloupec) & " AS Text FROM a_Ciselnik with (nolock) WHERE CiselnikID=@ID ORDER BY " & Poradi & ", ID", Database.Connection)
+        cm.Parameters.AddWithValue("@ID", IDCiselnik)
         Dim rd As SqlDataReader = Nothing
         Try
-            cm.Parameters.AddWithValue("@Ciselnik", IDCiselnik)
             rd = cm.ExecuteReader
             While rd.Read
                 Cbo.Items.Add(CInt(rd("ID")), Trim(rd("Text") & ""))
@@ -26,25 +37,25 @@ Public Class Ciselnik
         Finally
             Database.Close(rd, cm)
         End Try
-        Cbo.Value = IDSelected
+        Cbo.Value = IDVybrana
     End Sub
 
     ''' <summary>
-    ''' ID prvni polozky ciselniku IDCiselnik, jejiz sloupec Val_Sloupec odpovida textu Hodnota
-    ''' zvolenou metodou; -1, kdyz zadna.
+    ''' ID prvni polozky ciselniku IDCiselnik, jejiz Val_Sloupec odpovida Text podle Metoda; -1,
+    ''' kdyz zadna neni.
     ''' </summary>
-    Public Shared Function FindItem(ByVal IDCiselnik As Integer, ByVal Hodnota As String, ByVal Metoda As Core.Enums.MetodaHledani, ByVal Sloupec As Integer) As Integer
-        Dim vzor As String = Trim(Hodnota & "")
+    Public Shared Function FindItem(ByVal IDCiselnik As Integer, ByVal Text As String, ByVal Metoda As Core.Enums.MetodaHledani, Optional ByVal Sloupec As Integer = 1) As Integer
+        Dim Vzor As String
         Select Case Metoda
-            Case Core.Enums.MetodaHledani.Zacina : vzor = vzor & "%"
-            Case Core.Enums.MetodaHledani.Konci : vzor = "%" & vzor
-            Case Core.Enums.MetodaHledani.Presne
-            Case Else : vzor = "%" & vzor & "%"
+            Case Core.Enums.MetodaHledani.Presne : Vzor = Text
+            Case Core.Enums.MetodaHledani.Zacina : Vzor = Text & "%"
+            Case Core.Enums.MetodaHledani.Konci : Vzor = "%" & Text
+            Case Else : Vzor = "%" & Text & "%"
         End Select
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM a_Ciselnik WHERE CiselnikID=@Ciselnik AND Val_" & Math.Max(1, Math.Min(8, Sloupec)) & " LIKE @Vzor ORDER BY ID", Database.Connection)
+        Dim cm As New SqlCommand("SELECT min(ID) FROM a_Ciselnik with (nolock) WHERE CiselnikID=@ID AND Val_" & CInt(Sloupec) & " LIKE @Vzor", Database.Connection)
         Try
-            cm.Parameters.AddWithValue("@Ciselnik", IDCiselnik)
-            cm.Parameters.AddWithValue("@Vzor", vzor)
+            cm.Parameters.AddWithValue("@ID", IDCiselnik)
+            cm.Parameters.AddWithValue("@Vzor", Vzor)
             Dim v As Object = cm.ExecuteScalar
             If v Is Nothing OrElse IsDBNull(v) Then Return -1
             Return CInt(v)
@@ -52,5 +63,6 @@ Public Class Ciselnik
             Database.Close(cm)
         End Try
     End Function
+
 End Class
 End Namespace

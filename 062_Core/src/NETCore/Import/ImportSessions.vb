@@ -1,32 +1,33 @@
 Namespace NETCore.Import
 ''' <summary>
-''' Relace importu (IMPORT_Sessions): kdo, kdy a z jakeho souboru importoval a s jakym vysledkem.
+''' Záznam importů (IMPORT_Sessions): každý import založí relaci se svým názvem, popisem a
+''' souborem a na konci do ní zapíše výsledek; přehled importů (frmPrehledImportu) je ukazuje.
 ''' </summary>
 Public Class ImportSessions
 
-    ''' <summary>Zalozi relaci importu; vraci jeji ID.</summary>
+    ''' <summary>Založí relaci importu přihlášeného uživatele a vrátí její ID.</summary>
     Public Shared Function CreateSession(ByVal Nazev As String, ByVal Popis As String, ByVal Soubor As String) As Integer
-        Dim cm As New SqlCommand("INSERT INTO IMPORT_Sessions (Nazev, Popis, Soubor, ID_Uzivatel, Zacatek) VALUES (@Nazev, @Popis, @Soubor, @User, GETDATE()); SELECT SCOPE_IDENTITY()", Database.Connection)
+        Dim cmd As New SqlCommand("INSERT INTO IMPORT_Sessions (Nazev, Popis, Soubor, ID_Uzivatel, DatumZahajeni) VALUES (@Nazev, @Popis, @Soubor, @ID_Uzivatel, getdate()); SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
-            cm.Parameters.AddWithValue("@Nazev", If(Nazev, ""))
-            cm.Parameters.AddWithValue("@Popis", If(Popis, ""))
-            cm.Parameters.AddWithValue("@Soubor", If(Soubor, ""))
-            cm.Parameters.AddWithValue("@User", CurrentConnection.mdCurrent.User.ID)
-            Return CInt(cm.ExecuteScalar)
+            cmd.Parameters.AddWithValue("@Nazev", Nazev & "")
+            cmd.Parameters.AddWithValue("@Popis", Popis & "")
+            cmd.Parameters.AddWithValue("@Soubor", Soubor & "")
+            cmd.Parameters.AddWithValue("@ID_Uzivatel", Global.Core.CurrentConnection.mdCurrent.User.ID)
+            Return CInt(cmd.ExecuteScalar())
         Finally
-            Database.Close(cm)
+            Database.Close(cmd)
         End Try
     End Function
 
-    ''' <summary>Ukonci relaci importu s vysledkem Vysledek (prazdny = bez chyby).</summary>
+    ''' <summary>Ukončí relaci: čas ukončení a výsledek importu.</summary>
     Public Shared Sub EndSession(ByVal ID As Integer, ByVal Vysledek As String)
-        Dim cm As New SqlCommand("UPDATE IMPORT_Sessions SET Konec=GETDATE(), Vysledek=@Vysledek WHERE ID=@ID", Database.Connection)
+        Dim cmd As New SqlCommand("UPDATE IMPORT_Sessions SET DatumUkonceni=getdate(), Vysledek=@Vysledek WHERE ID=@ID", Database.Connection)
         Try
-            cm.Parameters.AddWithValue("@Vysledek", If(Vysledek, ""))
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
+            cmd.Parameters.AddWithValue("@Vysledek", Vysledek & "")
+            cmd.Parameters.AddWithValue("@ID", ID)
+            cmd.ExecuteNonQuery()
         Finally
-            Database.Close(cm)
+            Database.Close(cmd)
         End Try
     End Sub
 

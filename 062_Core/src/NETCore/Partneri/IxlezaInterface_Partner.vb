@@ -25,6 +25,9 @@ Public MustInherit Class IxlezaInterface_Partner
     '''<summary>Otevre nastaveni dodavatele.</summary>
     Public MustOverride Sub ShowSetting_Supplier(ByVal IDSupplier As Integer)
 
+    '''<summary>Otevre kartu osoby (kontaktni osoby partnera); True, kdyz se karta ulozila.</summary>
+    Public MustOverride Function OpenPerson(ByVal ID As Integer) As Boolean
+
     Public MustOverride Function List(ByVal HledanyText As String) As Integer
     Public MustOverride Function List(ByVal HledanyText As String, ByVal Metoda As Core.Enums.MetodaHledani) As Integer
     Public MustOverride Function List(ByVal HledanyText As String, ByVal StavKarty As Enums.StavKarty, ByVal PravniForma As Enums.PravniForma, ByVal Metoda As Core.Enums.MetodaHledani, ByVal Rozsah As Enums.RozsahHledani, ByVal ViewBranchSelect As Boolean) As Integer
@@ -35,8 +38,6 @@ Public MustInherit Class IxlezaInterface_Partner
     Public MustOverride Function Add_Dealer(ByVal IDSidlo As Integer) As Integer
     '''<summary>Vyber provozovny sidla; vraci jeji ID nebo -1.</summary>
     Public MustOverride Function AK_Upresnit_Provozovnu(ByVal IDSidlo As Integer) As Integer
-    '''<summary>Otevre kartu osoby partnera.</summary>
-    Public MustOverride Function OpenPerson(ByVal ID As Integer) As Boolean
 
     Public MustOverride Sub ShowSetting_Supplier(ByVal IDSupplier As Integer, ByVal Sekce As UI.SupllierSection)
     Public MustOverride Sub ShowSetting_EDI(ByVal IDSupplier As Integer)

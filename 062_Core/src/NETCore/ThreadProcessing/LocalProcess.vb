@@ -28,7 +28,7 @@ Public Class LocalProcess
     Public Event JustDoWorkCompleted(ByVal Result As Object, ByVal Canceled As Boolean)
     Public Event AsyncOperationBegin()
     Public Event AsyncOperationEnd()
-    ''' <summary>Vysledek prikazu Command (SQL) u procesu s ResultType DataSet.</summary>
+    ''' <summary>Vysledek prikazu (Command) typu DataSet nebo Recordset.</summary>
     Public Event DataSetLoaded(ByVal ds As DataSet)
     ''' <summary>Proces se spustil nebo skoncil (IsWorking).</summary>
     Public Event ProcessStateChanged(ByVal p As LocalProcess)
@@ -83,21 +83,24 @@ Public Class LocalProcess
         If AllowCancel AndAlso bw.IsBusy Then bw.CancelAsync()
     End Sub
 
+    Public Sub Dispose()
+        bw.Dispose()
+    End Sub
+
     Public Sub DoWorkReportProgress(ByVal Percent As Integer, Optional ByVal UserState As Object = Nothing)
         bw.ReportProgress(Percent, UserState)
     End Sub
 
     Private Sub bw_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles bw.DoWork
-        If (ResultType And ResultTypes.DataSet) = ResultTypes.DataSet AndAlso ResultType <> ResultTypes.Any AndAlso Trim(Command & "").Length > 0 Then
-            ' Prikaz bezi na vlastnim spojeni (Database.Connection otevira nove).
+        If Trim(Command & "").Length > 0 AndAlso (ResultType And (ResultTypes.DataSet Or ResultTypes.Recordset)) <> 0 Then
+            ' Prikaz bezi na vlastnim spojeni; prubeh 0 a 100 ohranicuje cekani na server.
+            bw.ReportProgress(0)
             Dim ds As New DataSet
-            Using cm As New SqlClient.SqlCommand(Command, Database.Connection)
-                If Timeout > 0 Then cm.CommandTimeout = Math.Max(1, Timeout \ 1000)
-                Using da As New SqlClient.SqlDataAdapter(cm)
-                    da.Fill(ds)
-                End Using
-                Database.Close(cm)
+            Using cn As SqlConnection = Database.Connection, da As New SqlDataAdapter(Command, cn)
+                da.SelectCommand.CommandTimeout = Timeout \ 1000
+                da.Fill(ds)
             End Using
+            bw.ReportProgress(100)
             e.Result = ds
         End If
         RaiseEvent DoWork(Me, e)
@@ -110,13 +113,13 @@ Public Class LocalProcess
 
     Private Sub bw_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles bw.RunWorkerCompleted
         If e.Error IsNot Nothing Then
-            UI.ErrorHandler.HandleErr(e.Error, System.Reflection.MethodBase.GetCurrentMethod())
+            NETCore.UI.ErrorHandler.HandleErr(e.Error, System.Reflection.MethodBase.GetCurrentMethod())
             RaiseEvent JustDoWorkCompleted(Nothing, True)
         ElseIf e.Cancelled Then
             RaiseEvent JustDoWorkCompleted(Nothing, True)
         Else
-            RaiseEvent JustDoWorkCompleted(e.Result, False)
             If TypeOf e.Result Is DataSet Then RaiseEvent DataSetLoaded(CType(e.Result, DataSet))
+            RaiseEvent JustDoWorkCompleted(e.Result, False)
         End If
         RaiseEvent AsyncOperationEnd()
         RaiseEvent ProcessStateChanged(Me)

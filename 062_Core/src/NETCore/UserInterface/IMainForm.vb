@@ -12,6 +12,6 @@ Public Interface IMainForm
     ''' <summary>Nastavi kurzor hlavniho okna (pri nacitani seznamu WaitCursor, pak Default).</summary>
     Sub SetCursor(ByVal c As System.Windows.Forms.Cursor)
     ''' <summary>Otevre formular uvnitr hlavniho okna.</summary>
-    Sub AddForm(ByVal Form As System.Windows.Forms.Form)
+    Sub AddForm(ByVal f As Ixleza.Controls.IForm)
 End Interface
 End Namespace

@@ -4,9 +4,21 @@ Namespace IO.Files.Enums
 ''' zadny druh.
 ''' </summary>
 Public Enum AttachDocType
+    ''' <summary>Zadny druh.</summary>
+    Undefined = -1
     ''' <summary>Prilohy smernice; nahled (FORM_SMERNICE) i uprava (Smernice) ctou tytez prilohy.</summary>
     Smernice = 41
     FORM_SMERNICE = Smernice
+    ''' <summary>Bez druhu, nebo vice druhu najednou.</summary>
+    NotSet_or_Multiple = -1
+    ''' <summary>Ukol spravce ukolu (PROJECT_Items), mimo projekt.</summary>
+    NeprojektovyUkol = 2002
+    ''' <summary>Udalost kalendare (PROJECT_Events).</summary>
+    ProjectUdalost = 71
+    ''' <summary>Prilohy (fotografie) karty zamestnance.</summary>
+    Zamestnanec = 34
+    ''' <summary>Dokumenty zamestnance (seznam souboru na jeho karte).</summary>
+    ZamProc = 35
     ''' <summary>Prilohy a obrazky karty partnera (ImageViewPartner).</summary>
     Partner = 10
     ''' <summary>Obrazky osoby partnera (frmKartaOsoby).</summary>

@@ -1,11 +1,12 @@
 Namespace NETCore.Payments.Enums
 ''' <summary>
-''' Formy uhrady (vyber doprav v Doprava.ListOfDopravniSluzby, forma uhrady partnera).
+''' Forma uhrady (ID_FormaUhrady) a druhy seznamu forem uhrady.
 ''' </summary>
 Public Enum PaymentTypes
+    ''' <summary>Hotove.</summary>
+    Cash = 1
     All = -1
     Hotove = 1
-    Cash = 1
     BankTransfer = 2
     DopravniSluzba = 3
 End Enum

@@ -1,70 +1,86 @@
 Namespace NETCore.Produkty.ActiveXControls
 ''' <summary>
-''' Volba sluzby (produktu ze SKLAD_Produkty): IDSluzba je ID vybraneho produktu, -1 zadny.
+''' Vyber sluzby (karta SKLAD_Produkty s Je_Sluzba=1) do polozky: rozbalovaci seznam kod - nazev
+''' a tlacitko pro vymazani. Zmena vybrane karty (i nastavenim IDSluzba) vyvola OnKartaChange.
 ''' </summary>
 Public Class Polozka_Sluzba
-    Inherits System.Windows.Forms.UserControl
+    Inherits UserControl
 
+    ''' <summary>Ktera cena se bere pro vybranou sluzbu.</summary>
     Public Enum TypCeny
-        MC = 1
+        MC = 0
+        velkoobchodní = 1
     End Enum
 
-    Private WithEvents CboSluzba As New ComboBox With {.Dock = DockStyle.Fill, .DropDownStyle = ComboBoxStyle.DropDownList, .DisplayMember = "Value"}
-    Private iLoaded As Boolean = False
+    Public Event OnKartaChange(ByVal cSluzbaID As Integer)
+    Private ReadOnly cboSluzba As New ComboBox With {.Dock = DockStyle.Fill, .DropDownStyle = ComboBoxStyle.DropDownList, .DisplayMember = "Nazev", .ValueMember = "ID"}
+    Private ReadOnly btnClear As New Button With {.Dock = DockStyle.Right, .Width = 24, .Text = "X"}
     Private iIDSluzba As Integer = -1
+    Private iLoading As Boolean = False
 
     Public Sub New()
-        MyBase.New()
-        Me.Controls.Add(CboSluzba)
+        Controls.Add(cboSluzba)
+        Controls.Add(btnClear)
+        AddHandler btnClear.Click, Sub() IDSluzba = -1
+        AddHandler cboSluzba.SelectedIndexChanged, AddressOf cboSluzba_SelectedIndexChanged
     End Sub
 
     Public Property IDPartner As Integer = -1
     Public Property p_VypocetCeny As TypCeny = TypCeny.MC
-    Public Property ViewClearButton As Boolean = True
-    Public Property ViewEditButton As Boolean = False
     Public Property ViewFindButton As Boolean = True
-
+    Public Property ViewEditButton As Boolean = True
+    Public Property ViewClearButton As Boolean
+        Get
+            Return btnClear.Visible
+        End Get
+        Set(value As Boolean)
+            btnClear.Visible = value
+        End Set
+    End Property
     Public Property isReadOnly As Boolean
         Get
-            Return Not CboSluzba.Enabled
+            Return Not cboSluzba.Enabled
         End Get
-        Set(ByVal value As Boolean)
-            CboSluzba.Enabled = Not value
+        Set(value As Boolean)
+            cboSluzba.Enabled = Not value
+            btnClear.Enabled = Not value
         End Set
     End Property
 
+    ''' <summary>ID vybrane sluzby, -1 zadna.</summary>
     Public Property IDSluzba As Integer
         Get
             Return iIDSluzba
         End Get
-        Set(ByVal value As Integer)
-            iIDSluzba = value
-            If Me.DesignMode OrElse value < 1 Then Return
+        Set(value As Integer)
             Nacist()
-            For Each item As KeyValuePair(Of Integer, String) In CboSluzba.Items
-                If item.Key = value Then CboSluzba.SelectedItem = item
-            Next
+            iLoading = True
+            cboSluzba.SelectedValue = value
+            If value <= 0 OrElse cboSluzba.SelectedIndex < 0 Then cboSluzba.SelectedIndex = -1
+            iLoading = False
+            If iIDSluzba <> value Then
+                iIDSluzba = value
+                RaiseEvent OnKartaChange(value)
+            End If
         End Set
     End Property
 
     Private Sub Nacist()
-        If iLoaded Then Return
-        iLoaded = True
-        Dim cm As New SqlCommand("SELECT ID, Kod_Zbozi FROM SKLAD_Produkty ORDER BY Kod_Zbozi", Database.Connection)
-        Dim rd As SqlDataReader = cm.ExecuteReader()
-        While rd.Read()
-            CboSluzba.Items.Add(New KeyValuePair(Of Integer, String)(CInt(rd("ID")), rd("Kod_Zbozi") & ""))
-        End While
-        Database.Close(rd, cm)
+        If cboSluzba.DataSource IsNot Nothing OrElse DesignMode OrElse NETCore.Database.Connection Is Nothing Then Exit Sub
+        Dim t As New DataTable
+        Using da As New SqlDataAdapter("SELECT ID, isnull(Kod_Zbozi,'') + ' - ' + isnull(Nazev_2,'') as Nazev FROM SKLAD_Produkty WHERE isnull(Je_Sluzba,0)=1 ORDER BY Kod_Zbozi", NETCore.Database.Connection)
+            da.Fill(t)
+        End Using
+        cboSluzba.DataSource = t
     End Sub
 
-    Private Sub CboSluzba_DropDown(sender As Object, e As EventArgs) Handles CboSluzba.DropDown
-        Nacist()
+    Private Sub cboSluzba_SelectedIndexChanged(sender As Object, e As EventArgs)
+        If iLoading OrElse cboSluzba.SelectedValue Is Nothing OrElse TypeOf cboSluzba.SelectedValue Is DataRowView Then Exit Sub
+        Dim ID As Integer = CInt(cboSluzba.SelectedValue)
+        If ID <> iIDSluzba Then
+            iIDSluzba = ID
+            RaiseEvent OnKartaChange(ID)
+        End If
     End Sub
-
-    Private Sub CboSluzba_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles CboSluzba.SelectionChangeCommitted
-        If CboSluzba.SelectedItem IsNot Nothing Then iIDSluzba = CType(CboSluzba.SelectedItem, KeyValuePair(Of Integer, String)).Key
-    End Sub
-
 End Class
 End Namespace

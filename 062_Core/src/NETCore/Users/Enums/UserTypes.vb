@@ -3,7 +3,19 @@ Namespace NETCore.Users.Enums
 ''' Druh osob v seznamu Users.UI.GetList.
 ''' </summary>
 Public Enum UserTypes
+    ''' <summary>Vsichni uzivatele i zamestnanci.</summary>
+    All = 0
     ''' <summary>Zamestnanci (UZIVATELE.Je_Zamestnanec).</summary>
     Employee = 2
+    ''' <summary>Pracovnici: zamestnanci.</summary>
+    Pracovnik = Employee
+    ''' <summary>Vedouci (nadrizene osoby) jsou zamestnanci.</summary>
+    vedouci = Employee
+    ''' <summary>Zamestnanci, jako Employee.</summary>
+    Zamestnanec = 2
+    ''' <summary>Obchodnici (obchodni zastupci): vsechny osoby.</summary>
+    Obchodnik = 3
+    ''' <summary>Obchodnici, jako Obchodnik.</summary>
+    Salesman = 3
 End Enum
 End Namespace

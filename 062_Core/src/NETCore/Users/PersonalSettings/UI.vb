@@ -38,5 +38,47 @@ Public Class UI
             End If
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Zmena hesla prihlaseneho uzivatele: stare heslo, nove heslo a jeho potvrzeni. Nove heslo
+    ''' se zapise do jeho uctu (UZIVATELE_Ucty.Heslo) tak, jak jej porovnava prihlaseni (013).
+    ''' </summary>
+    Public Shared Sub ShowPasswordChanger()
+        Dim Hodnoty As Dictionary(Of String, Object) = EditorZaznamu.Upravit(Nothing, "Změna hesla", New List(Of EditorZaznamu.Pole) From {
+            New EditorZaznamu.Pole("HesloStare", "Současné heslo", EditorZaznamu.TypPole.Heslo),
+            New EditorZaznamu.Pole("HesloNove", "Nové heslo", EditorZaznamu.TypPole.Heslo),
+            New EditorZaznamu.Pole("HesloPotvrzeni", "Potvrzení hesla", EditorZaznamu.TypPole.Heslo)}, Nothing)
+        If Hodnoty Is Nothing Then Exit Sub
+        Dim Nove As String = CStr(Hodnoty("HesloNove"))
+        Dim Chyba As String = ""
+        Dim cm As New SqlCommand("SELECT Heslo FROM UZIVATELE_Ucty WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", Core.CurrentConnection.mdCurrent.User.IDAccount)
+            If Trim(cm.ExecuteScalar & "") <> CStr(Hodnoty("HesloStare")) Then
+                Chyba = "Současné heslo není správné."
+            ElseIf ChybaHesla(Nove) <> "" Then
+                Chyba = ChybaHesla(Nove)
+            ElseIf Nove <> CStr(Hodnoty("HesloPotvrzeni")) Then
+                Chyba = "Nové heslo a jeho potvrzení se liší."
+            Else
+                cm.CommandText = "UPDATE UZIVATELE_Ucty SET Heslo=@Heslo WHERE ID=@ID"
+                cm.Parameters.AddWithValue("@Heslo", Nove)
+                cm.ExecuteNonQuery()
+            End If
+        Finally
+            Database.Close(cm)
+        End Try
+        Ixleza.Controls.UI.MsgboxTranslated(If(Chyba = "", "Heslo bylo změněno.", Chyba), If(Chyba = "", MsgBoxStyle.Information, MsgBoxStyle.Exclamation), "Změna hesla", "")
+    End Sub
+
+    ''' <summary>
+    ''' Prihlaseni (013) porovnava napsane heslo (nejvyse 30 znaku) s ulozenym bez okrajovych mezer;
+    ''' heslo, ktere se tak neshoduje, nebo prazdne vrati popis chyby, jinak "".
+    ''' </summary>
+    Friend Shared Function ChybaHesla(ByVal Heslo As String) As String
+        If Trim(Heslo).Length = 0 OrElse Trim(Heslo) <> Heslo Then Return "Heslo nesmí být prázdné ani začínat či končit mezerou."
+        If Heslo.Length > 30 Then Return "Heslo může mít nejvýše 30 znaků."
+        Return ""
+    End Function
 End Class
 End Namespace

@@ -1,0 +1,11 @@
+Namespace Setting.Enums
+''' <summary>
+''' Sekce okna nastaveni (Setting.UI.ShowSetting). Hodnoty jsou jako v Core.Shared.Setting.Enums
+''' .SectionList (038): navrhy mezd maji sekci mezd (PS_Mzdy), mzdove skupiny PS_Mzdy_Skupiny.
+''' </summary>
+Public Enum SectionList
+    MZDY_NAVRHY = 61
+    ''' <summary>Mzdove skupiny (MZDY_CIS_Skupiny).</summary>
+    SallaryGroups = 62
+End Enum
+End Namespace
