@@ -1,10 +1,10 @@
 ''' <summary>
-''' Vyber dokladu: ktere dodaci listy seznam dokladu (Seznam_Doklady.ViewPrijateDodaciListy)
-''' ukazuje.
+''' Vyber dokladu: volby zobrazeni dodacich listu, ktere ctou AX_Doklad a seznamy dokladu.
 ''' </summary>
 Public Class GrmGetDoklady
-    <Flags()> Public Enum ZobrazeniDodacichListu
+    Public Enum ZobrazeniDodacichListu
         Vse = -1
-        None = 0
+        CelyDoklad = 0
+        Pouze_zvolene_typy = 1
     End Enum
 End Class

@@ -19,6 +19,8 @@ Public Enum AttachDocType
     Zamestnanec = 34
     ''' <summary>Dokumenty zamestnance (seznam souboru na jeho karte).</summary>
     ZamProc = 35
+    ''' <summary>Prilohy nakladoveho listu (DOPRAVA_NakladoveListy); seznam listu pocita prilohy druhu 9.</summary>
+    AttachDoc_Dokument_NakladovyList = 9
     ''' <summary>Prilohy a obrazky karty partnera (ImageViewPartner).</summary>
     Partner = 10
     ''' <summary>Obrazky osoby partnera (frmKartaOsoby).</summary>

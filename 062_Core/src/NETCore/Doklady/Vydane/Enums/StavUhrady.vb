@@ -1,6 +1,6 @@
 Namespace NETCore.Doklady.Vydane.Enums
 ''' <summary>
-''' Stav uhrady dokladu (filtr seznamu dokladu, Seznam_Doklady.ViewStavUhrady).
+''' Stav uhrady vydanych dokladu, podle ktereho se nabizene doklady zuzuji; Vse nezuzuje.
 ''' </summary>
 Public Enum StavUhrady
     Vse = -1
