@@ -412,3 +412,14 @@ CREATE TABLE SYSTEM_Kontakty_Konkurence_Cenik (
     Datum datetime NULL
 )
 GO
+
+-- Dial requests to the telephone exchange (PBX.UI.RequestDialNumber; its helper server dials).
+CREATE TABLE PHONE_DialRequests (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Line int NULL,
+    Number nvarchar(100) NULL,
+    ID_Partner int NULL,
+    ID_Uzivatel int NULL,
+    Datum datetime NULL
+)
+GO

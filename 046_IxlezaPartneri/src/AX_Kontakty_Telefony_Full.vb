@@ -162,8 +162,8 @@ Public Class AX_Kontakty_Telefony_Full
     ''' index 0 is ID, 1 is ID_Parent, 2 is ObsahKontaktu_Unicode and 4 is TypKontaktuID.
     ''' </summary>
     Private Sub Grd_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles Grd.InitializeLayout
-        e.Layout.Override.CellClickAction = CellClickAction.RowSelect
-        e.Layout.Override.SelectTypeRow = SelectType.Single
+        e.Layout.Override.CellClickAction = UltraWinGrid.CellClickAction.RowSelect
+        e.Layout.Override.SelectTypeRow = UltraWinGrid.SelectType.Single
         e.Layout.AutoFitStyle = AutoFitStyle.ResizeAllColumns
         Dim i As Integer
 

@@ -203,7 +203,7 @@ Public Class frmEDILogins
 
         Das = New DeliveryAdreses
         Request = aciWs.GetResult("ComShipTo")
-        Using reader = Xml.XmlReader.Create(New IO.StringReader(Request.OuterXml))
+        Using reader = Xml.XmlReader.Create(New System.IO.StringReader(Request.OuterXml))
             ' ReadToFollowing finds every ComShipTo element at any depth, in document order.
             Do While reader.ReadToFollowing("ComShipTo")
                 Da = New DeliveryAdress(CInt(reader.GetAttribute("Id")), reader.GetAttribute("Name"), reader.GetAttribute("Street"), reader.GetAttribute("City"))

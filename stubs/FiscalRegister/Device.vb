@@ -56,6 +56,8 @@ Public Class Device
         Catch ex As SocketException
             ' Stopped.
         Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException
+            ' Stopped between two accepts (Mono: not listening).
         End Try
     End Sub
 

@@ -24,7 +24,7 @@ Namespace Infragistics.UltraChart.Shared.Styles
         LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style : LinearStart
     End Enum
     Public Enum ColorScaling
-        None = 0 : Increasing : Decreasing : Random : Oscillating
+        None = 0 : Increasing : Decreasing : Random : Oscillating : Series
     End Enum
     Public Enum LegendLocation
         Left = 0 : Right : Top : Bottom : Inside

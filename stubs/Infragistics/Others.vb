@@ -785,6 +785,11 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub Add(item As UltraListViewItem)
             item.Selected = True
         End Sub
+        ''' <summary>Selects the item; with clearExistingSelection the others are unselected first.</summary>
+        Public Sub Add(item As UltraListViewItem, clearExistingSelection As Boolean)
+            If clearExistingSelection Then Clear()
+            item.Selected = True
+        End Sub
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return _base.Cast(Of UltraListViewItem).ToList.GetEnumerator
         End Function
@@ -1067,8 +1072,15 @@ Namespace Infragistics.Win.UltraActivityIndicator
         Public Sub Start()
             AnimationEnabled = True
         End Sub
+        ''' <summary>Starts the animation; resetPosition is accepted (the marquee restarts by itself).</summary>
+        Public Sub Start(resetPosition As Boolean)
+            Start()
+        End Sub
         Public Sub [Stop]()
             AnimationEnabled = False
+        End Sub
+        Public Sub [Stop](resetPosition As Boolean)
+            [Stop]()
         End Sub
     End Class
 End Namespace

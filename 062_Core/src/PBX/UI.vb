@@ -25,5 +25,24 @@ Public Class UI
             NETCore.Database.Close(Cmd)
         End Try
     End Function
+
+    ''' <summary>
+    ''' Zapise pozadavek, aby ustredna na lince Line vytocila cislo Number (PHONE_DialRequests);
+    ''' pomocny server ustredny ho vyridi. Bez linky (-1) se nic nezapise. Vraci True, kdyz byl
+    ''' pozadavek zapsan.
+    ''' </summary>
+    Public Shared Function RequestDialNumber(ByVal Line As Integer, ByVal Number As String, ByVal IDPartner As Integer) As Boolean
+        If Line < 0 Then Return False
+        Dim Cmd As New SqlCommand("INSERT INTO PHONE_DialRequests (Line, Number, ID_Partner, ID_Uzivatel, Datum) VALUES (@Line, @Number, @Partner, @User, getdate())", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@Line", Line)
+            Cmd.Parameters.AddWithValue("@Number", Number & "")
+            Cmd.Parameters.AddWithValue("@Partner", IDPartner)
+            Cmd.Parameters.AddWithValue("@User", CurrentConnection.mdCurrent.User.ID)
+            Return Cmd.ExecuteNonQuery() > 0
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
 End Class
 End Namespace

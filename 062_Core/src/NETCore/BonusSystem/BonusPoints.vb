@@ -98,5 +98,22 @@ Public Class BonusPoints
         Return r
     End Function
 
+    ''' <summary>
+    ''' Pripise partnerovi pocatecni body ke dni Datum (zadane rucne, bez dokladu: ID_Document -1).
+    ''' </summary>
+    Public Shared Sub AddStartPoints(ByVal IDPartner As Integer, ByVal Points As Integer, ByVal Datum As Date)
+        Dim cm As New SqlCommand("INSERT INTO SYSTEM_Kontakty_BonusPoints (ID_Partner, Points, Date, InfoText, UserID, ID_Document) VALUES (@ID, @Points, @Date, @Info, @User, -1)", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDPartner)
+            cm.Parameters.AddWithValue("@Points", Points)
+            cm.Parameters.AddWithValue("@Date", Datum)
+            cm.Parameters.AddWithValue("@Info", Ixleza.Controls.TSaver.TranslateObject("Počáteční stav"))
+            cm.Parameters.AddWithValue("@User", CurrentConnection.mdCurrent.User.ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
 End Class
 End Namespace

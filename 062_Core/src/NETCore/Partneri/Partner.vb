@@ -804,5 +804,47 @@ Public Class Partner
     End Function
 #End Region
 
+#Region "Udaje partnera"
+    ''' <summary>Udaje partnera pro doklady (PartnerInfo).</summary>
+    Public Structure PartnerData
+        Public ID As Integer
+        Public Nazev As String
+        Public nums_ICO As String
+        Public Adresa_Ulice As String
+        Public Adresa_Mesto As String
+        Public IDCurrency As Integer
+    End Structure
+
+    ''' <summary>Mena partnera (SYSTEM_Kontakty.ID_Mena); -1, kdyz nema zadnou.</summary>
+    Public Shared Function IDCurrency(ByVal ID As Integer) As Integer
+        Dim v As Integer = CInt(Val(Hodnota(ID, "ID_Mena") & ""))
+        Return If(v > 0, v, -1)
+    End Function
+
+    ''' <summary>
+    ''' Udaje partnera ID (nazev, ICO, adresa) pro doklad v mene IDCurrency (-1: mena partnera).
+    ''' Neexistujici partner da prazdne udaje.
+    ''' </summary>
+    Public Shared Function PartnerInfo(ByVal ID As Integer, ByVal IDCurrency As Integer) As PartnerData
+        Dim r As New PartnerData With {.ID = ID, .Nazev = "", .nums_ICO = "", .Adresa_Ulice = "", .Adresa_Mesto = "", .IDCurrency = IDCurrency}
+        Dim cm As New SqlCommand("SELECT NazevFirmy, ICO, Ulice, Mesto, ID_Mena FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            rd = cm.ExecuteReader
+            If rd.Read Then
+                r.Nazev = Trim(rd("NazevFirmy") & "")
+                r.nums_ICO = Trim(rd("ICO") & "")
+                r.Adresa_Ulice = Trim(rd("Ulice") & "")
+                r.Adresa_Mesto = Trim(rd("Mesto") & "")
+                If IDCurrency < 1 Then r.IDCurrency = CInt(Val(rd("ID_Mena") & ""))
+            End If
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Return r
+    End Function
+#End Region
+
 End Class
 End Namespace

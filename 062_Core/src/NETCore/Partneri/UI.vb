@@ -42,9 +42,12 @@ Public Class UI
         Naplnit(Cbo, New SqlCommand("SELECT ID, Nazev FROM SYSTEM_Kontakty_SkupinyObjednavek ORDER BY Nazev", Database.Connection), -1, True, Ixleza.Controls.TSaver.TranslateObject("<nenastaveno>"))
     End Sub
 
-    ''' <summary>Provozovny partnera IDPartner (-1 = vsech partneru), vybrana IDSelected.</summary>
-    Public Shared Sub FillListOfProvozovny(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDPartner As Integer, ByVal IDSelected As Integer)
-        Dim cm As New SqlCommand("SELECT ID, NazevFirmy FROM SYSTEM_Kontakty WHERE isnull(Je_Provozovna,0)=1 AND (@ID<1 OR ID_Centraly=@ID) ORDER BY NazevFirmy", Database.Connection)
+    ''' <summary>
+    ''' Provozovny partnera IDPartner (-1 = vsech partneru), vybrana IDSelected; s VcetneSidla je
+    ''' v seznamu i partner sam.
+    ''' </summary>
+    Public Shared Sub FillListOfProvozovny(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDPartner As Integer, ByVal IDSelected As Integer, Optional ByVal VcetneSidla As Boolean = False)
+        Dim cm As New SqlCommand("SELECT ID, NazevFirmy FROM SYSTEM_Kontakty WHERE (isnull(Je_Provozovna,0)=1 AND (@ID<1 OR ID_Centraly=@ID))" & If(VcetneSidla, " OR ID=@ID", "") & " ORDER BY NazevFirmy", Database.Connection)
         cm.Parameters.AddWithValue("@ID", IDPartner)
         Naplnit(Cbo, cm, IDSelected, True)
     End Sub
@@ -66,6 +69,11 @@ Public Class UI
         f.Controls.Add(ctl)
         ctl.Nacist(IDPartner)
         f.Show()
+    End Sub
+
+    ''' <summary>Zakladni typy kontaktu (polozky ciselniku 31, jako seznam typu kontaktu), vybrany IDSelected.</summary>
+    Public Shared Sub FillListOfBaseContactTypes(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer)
+        Ciselniky.Ciselnik.FillList(31, Cbo, 1, IDSelected)
     End Sub
 
 End Class

@@ -12,6 +12,10 @@ Public Class ErrorHandler
     Public Overloads Shared Sub HandleErr(ByVal Ex As Exception, ByVal Method As System.Reflection.MethodBase, ByVal InterfaceType As Core.Login.Enums.InterfaceTypes)
         Core.[Shared].ErrorHandler.HandleErr(Ex, Method)
     End Sub
+    ''' <summary>Chyba z okna Owner; okno se pro vystup nepotrebuje.</summary>
+    Public Overloads Shared Sub HandleErr(ByVal Ex As Exception, ByVal Method As System.Reflection.MethodBase, ByVal Owner As System.Windows.Forms.IWin32Window)
+        Core.[Shared].ErrorHandler.HandleErr(Ex, Method)
+    End Sub
     ''' <summary>Chyba bez udane metody: vypise se s metodou, ktera HandleErr volala.</summary>
     Public Overloads Shared Sub HandleErr(ByVal Ex As Exception)
         HandleErr(Ex, New System.Diagnostics.StackFrame(1).GetMethod())

@@ -1,0 +1,22 @@
+Namespace NETCore.ObchodniPripady
+''' <summary>
+''' Obchodni pripady: rozhrani, ktere implementuje cast ObchodniPripady (051, PCL) a ktere
+''' program pri startu preda do ActiveClass.
+''' </summary>
+Public MustInherit Class Pripad
+
+    ''' <summary>Implementace casti ObchodniPripady (MapClasses).</summary>
+    Public Shared Property ActiveClass As Pripad
+
+    ''' <summary>Zalozi pripad; vraci jeho ID nebo -1.</summary>
+    Public MustOverride Function Add() As Integer
+    ''' <summary>Zalozi pripad partnera IDPartner; vraci jeho ID nebo -1.</summary>
+    Public MustOverride Function Add(ByVal IDPartner As Integer) As Object
+    ''' <summary>Otevre kartu pripadu ID.</summary>
+    Public MustOverride Sub Open(ByVal ID As Integer)
+    ''' <summary>Seznam pripadu partnera k vyberu; vraci ID vybraneho nebo -1.</summary>
+    Public MustOverride Function List(ByVal IDPartner As Integer) As Integer
+    Public MustOverride Function List() As Integer
+
+End Class
+End Namespace

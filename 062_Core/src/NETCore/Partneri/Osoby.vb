@@ -1,0 +1,21 @@
+Namespace NETCore.Partneri
+''' <summary>
+''' Kontaktni osoby partneru (SYSTEM_Kontakty_Osoby).
+''' </summary>
+Public Class Osoby
+
+    ''' <summary>Partner (ID_Kontakt), ke kteremu osoba ID patri; -1, kdyz osoba neni.</summary>
+    Public Shared Function IDPartnera(ByVal ID As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT ID_Kontakt FROM SYSTEM_Kontakty_Osoby WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+End Class
+End Namespace
