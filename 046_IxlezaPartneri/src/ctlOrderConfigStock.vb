@@ -30,8 +30,8 @@ Public Class ctlOrderConfigStock
 
         SeznamSkladu(cboStrediskoAlternativa, New WarehouseListOptions With {.SelectID = Partner.CustomOrder_StockIDAlternativeStock(iIDPartner), .JenHlavni = True})
 
-        ListOfDopravniSluzby(cboTrasaAlternativa, Partner.CustomOrder_StockIDTransport(iIDPartner))
-        ListOfDopravniSluzby(cboDoprava)
+        Doprava.ListOfDopravniSluzby(cboTrasaAlternativa, Partner.CustomOrder_StockIDTransport(iIDPartner))
+        Doprava.ListOfDopravniSluzby(cboDoprava)
 
         ' The LEFT JOIN lists every active level-1 warehouse even when the partner has no settings
         ' row for it. Such warehouses get Poradi 9999, all flags 0, WhsOption 0, times 0 and
@@ -58,7 +58,7 @@ Public Class ctlOrderConfigStock
                             "						isnull(Settings.EnableTimeAlternative,0) as EnableTimeAlternative " &
                             "FROM				PROVOZOVNY_CIS_Sklady with (nolock) " &
                             "						LEFT JOIN " &
-                            "					   (SELECT * FROM SYSTEM_Kontakty_SettingsOrder with (nolock) WHERE IDOrderType=" & OrderTypes.STOCK_CUSTOM & " AND IDPartner=" & iIDPartner & ")  Settings ON Settings.IDSklad=PROVOZOVNY_CIS_Sklady.ID" &
+                            "					   (SELECT * FROM SYSTEM_Kontakty_SettingsOrder with (nolock) WHERE IDOrderType=" & Core.NETCore.Enums.OrderTypes.STOCK_CUSTOM & " AND IDPartner=" & iIDPartner & ")  Settings ON Settings.IDSklad=PROVOZOVNY_CIS_Sklady.ID" &
                             " WHERE" &
                             "			PROVOZOVNY_CIS_Sklady.ID_Level=1 AND " &
                             "						isnull(PROVOZOVNY_CIS_Sklady.Archivace,0)=0 " &
@@ -519,14 +519,14 @@ Public Class ctlOrderConfigStock
             ' Deleting and re-inserting avoids matching existing rows by IDSklad. The grid already
             ' holds every active level-1 warehouse, so the whole set is rewritten.
             sqlCommand1.CommandText = "DELETE	SYSTEM_Kontakty_SettingsOrder " &
-                                      " WHERE IDOrderType=" & OrderTypes.STOCK_CUSTOM & " AND IDPartner=" & iIDPartner & "  "
+                                      " WHERE IDOrderType=" & Core.NETCore.Enums.OrderTypes.STOCK_CUSTOM & " AND IDPartner=" & iIDPartner & "  "
             sqlCommand1.ExecuteNonQuery()
 
             Dim ugr As UltraGridRow
             For Each ugr In grd.Rows
                 ' Appending "" turns Nothing or DBNull into an empty string, which Val reads as 0.
                 Dim iIDSklad As Integer = Val(ugr.Cells("IDSklad").Value & "")
-                Dim iIDStredisko As Integer = IDStredisko(iIDSklad)
+                Dim iIDStredisko As Integer = Sklady.IDStredisko(iIDSklad)
                 Dim iOrderHour As Integer = Val(ugr.Cells("OrderHour").Value & "")
 
                 Dim iIDDoprava As Integer = Val(ugr.Cells("IDDoprava").Value & "")
@@ -564,7 +564,7 @@ Public Class ctlOrderConfigStock
                                                                 "				ActiveRule, " &
                                                                 "				EnableQtyAlternative, " &
                                                                 "				EnableTimeAlternative " &
-                                                                "				)  SELECT  " & OrderTypes.STOCK_CUSTOM & ", " &
+                                                                "				)  SELECT  " & Core.NETCore.Enums.OrderTypes.STOCK_CUSTOM & ", " &
                                                                 "				" & iIDPartner & ", " &
                                                                 "				" & iIDSklad & ", " &
                                                                 "				" & IIf(Val(ugr.Cells("ValidMo").Value & "") = 1, 1, 0) & ", " &

@@ -8,5 +8,7 @@ Public Enum OrderTypes
     PersonalFast = 2
     Stock = 3
     StockProducent = 4
+    ' Jmeno, ktere pouziva ctlOrderConfigStock (vlastni nastaveni skladove objednavky).
+    STOCK_CUSTOM = Stock
 End Enum
 End Namespace

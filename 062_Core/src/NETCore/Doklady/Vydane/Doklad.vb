@@ -4,6 +4,17 @@ Namespace NETCore.Doklady.Vydane
 ''' </summary>
 Public Class Doklad
 
+    Private Shared iInterface As IxlezaInterface_Doklady = Nothing
+
+    ''' <summary>Rozhrani casti Vydej, ktere program pri startu preda.</summary>
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Doklady)
+        iInterface = Value
+    End Sub
+
+    Public Shared Function GetNew() As IxlezaInterface_Doklady
+        Return iInterface
+    End Function
+
     ''' <summary>Doprava dokladu (DOKLADY.ID_Doprava); doklad bez dopravy nebo neexistujici da -1.</summary>
     Public Shared ReadOnly Property IDDoprava(ByVal ID As Integer) As Integer
         Get

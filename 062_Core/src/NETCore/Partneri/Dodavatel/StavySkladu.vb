@@ -22,6 +22,11 @@ Public Class StavySkladu
         End Try
     End Sub
 
+    ''' <summary>Odstrani polozku stavu skladu ID.</summary>
+    Public Shared Sub DeleteItem(ByVal ID As Integer)
+        Cenik.Provest("DELETE FROM SYSTEM_Kontakty_Dodavatele_StavSkladu WHERE ID=@ID", ID)
+    End Sub
+
     Public Shared Sub ClearItems(ByVal IDDodavatel As Integer)
         Cenik.Provest("DELETE FROM SYSTEM_Kontakty_Dodavatele_StavSkladu WHERE ID_Partner=@ID", IDDodavatel)
     End Sub

@@ -45,5 +45,16 @@ Public Class Karta
         End Try
     End Sub
 
+    Private Shared iInterface As IxlezaInterface_Karta = Nothing
+
+    ''' <summary>Rozhrani casti Sklad, ktere program pri startu preda.</summary>
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Karta)
+        iInterface = Value
+    End Sub
+
+    Public Shared Function GetNew() As IxlezaInterface_Karta
+        Return iInterface
+    End Function
+
 End Class
 End Namespace

@@ -1,0 +1,20 @@
+Namespace NETCore.Banka
+''' <summary>
+''' Bankovni doklady z jinych casti: drzi rozhrani casti Banka, ktere program pri startu preda.
+''' </summary>
+Public Class BankovniDoklad
+
+    Private Shared iInterface As IxlezaInterface_BankovniDoklad = Nothing
+
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_BankovniDoklad)
+        iInterface = Value
+    End Sub
+
+    Public Shared ReadOnly Property GetInterface As IxlezaInterface_BankovniDoklad
+        Get
+            Return iInterface
+        End Get
+    End Property
+
+End Class
+End Namespace
