@@ -131,12 +131,14 @@ CREATE TABLE SYSTEM_Kontakty_Vystrahy (
 )
 GO
 
--- A partner's phones, e-mails and other contacts (AX_Kontakty_Telefony; Partner.AddKontakt).
+-- A partner's phones, e-mails and other contacts (AX_Kontakty_Telefony; Partner.AddKontakt;
+-- TypKontaktuID 424: e-shop e-mail, Core's Partneri.Email).
 CREATE TABLE SYSTEM_Kontakty_SeznamKontaktu (
     ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Kontakt int NULL,
-    ID_Typ int NULL,
+    KontaktID int NULL,
+    TypKontaktuID int NULL,
     ObsahKontaktu nvarchar(255) NULL,
+    ObsahKontaktu_Unicode nvarchar(255) NULL,
     Popis nvarchar(255) NULL,
     TypO int NULL,
     TypA int NULL,

@@ -57,6 +57,7 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Enum HeaderClickAction
         [Default] = 0 : [Select] : SortSingle : SortMulti : ExternalSortSingle : ExternalSortMulti
         SortMultiSelectExtended
+        SelectExclusive
     End Enum
     Public Enum RowSizing
         [Default] = 0 : Fixed : Free : AutoFixed : AutoFree : Sychronized
@@ -89,6 +90,7 @@ Namespace Infragistics.Win.UltraWinGrid
         [Default] = 0 : Edit : EditButton : CheckBox : DropDown : DropDownList : DropDownValidate : Button : DropDownCalendar : [Date] : DateTime : Time : [Integer] : [Double] : Currency : URL : Image
         CurrencyNonNegative
         TextBox
+        NoEdit
     End Enum
     Public Enum SortIndicator
         [Default] = 0 : None : Ascending : Descending : Disabled
@@ -101,6 +103,8 @@ Namespace Infragistics.Win.UltraWinGrid
         ExpandAll
         ToggleCellSel
         ToggleEditMode
+        NextRowByTabSequence
+        PrevRowByTabSequence
     End Enum
     Public Enum SummaryType
         Average = 0 : Count : Formula : Maximum : Minimum : Sum : Custom
@@ -1105,6 +1109,22 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub Refresh()
             Grid.InvalidateRow(Shown.Index)
         End Sub
+        ''' <summary>The appearance of all the row's cells (the row's own appearance).</summary>
+        Public ReadOnly Property CellAppearance As Appearance
+            Get
+                Return Appearance
+            End Get
+        End Property
+        ''' <summary>True once the row is no longer shown by a grid.</summary>
+        Public ReadOnly Property Disposed As Boolean
+            Get
+                If Shown.DataGridView Is Nothing OrElse Shown.Index < 0 OrElse Shown.Index >= Grid.BaseRows.Count Then Return True
+                Return Grid.BaseRows(Shown.Index) IsNot Shown
+            End Get
+        End Property
+        Public Sub PerformAutoSize()
+            If Not Disposed Then Grid.AutoResizeRow(Shown.Index)
+        End Sub
         Public Sub Refresh(action As Object)
             If TypeOf action Is RefreshRow AndAlso CType(action, RefreshRow) = RefreshRow.FireInitializeRow Then Grid.FireInitializeRow(Me)
             Refresh()
@@ -1185,6 +1205,9 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return DataRows.Cast(Of Object).ToArray
             End Get
         End Property
+        Public Sub Refresh(action As Object, fireInitializeRow As Boolean)
+            Refresh(If(fireInitializeRow, RefreshRow.FireInitializeRow, action))
+        End Sub
         Public Sub Refresh(action As Object)
             If TypeOf action Is RefreshRow AndAlso CType(action, RefreshRow) = RefreshRow.FireInitializeRow Then
                 For Each r In DataRows.ToList
@@ -1198,7 +1221,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub CollapseAll(recursive As Boolean)
         End Sub
         Public Function GetEnumerator() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
-            Return DataRows.ToList.GetEnumerator
+            Return New RowEnumerator(DataRows.ToList)
         End Function
         Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
             Return GetEnumerator()
@@ -1774,8 +1797,8 @@ Namespace Infragistics.Win.UltraWinGrid
                 Case UltraGridAction.EnterEditMode : Return BeginEdit(True)
                 Case UltraGridAction.ExitEditMode : Return EndEdit()
                 Case UltraGridAction.CommitRow : Return EndEdit()
-                Case UltraGridAction.AboveCell, UltraGridAction.PrevRow : Return MoveRow(-1)
-                Case UltraGridAction.BelowCell, UltraGridAction.NextRow : Return MoveRow(1)
+                Case UltraGridAction.AboveCell, UltraGridAction.PrevRow, UltraGridAction.PrevRowByTabSequence : Return MoveRow(-1)
+                Case UltraGridAction.BelowCell, UltraGridAction.NextRow, UltraGridAction.NextRowByTabSequence : Return MoveRow(1)
                 Case UltraGridAction.FirstRowInBand, UltraGridAction.FirstRowInGrid
                     Dim r = Rows.VisibleRows.FirstOrDefault
                     Return r IsNot Nothing AndAlso r.Activate

@@ -40,6 +40,9 @@ Namespace Infragistics.Win.UltraWinListView
             MyBase.Clear()
             Owner.Groups.Clear()
         End Sub
+        Public Overloads Function Exists(key As String) As Boolean
+            Return Item(key) IsNot Nothing
+        End Function
     End Class
 
     Partial Public Class UltraListView
@@ -91,3 +94,24 @@ Namespace Infragistics.Win.UltraWinListView
 
 End Namespace
 
+Namespace Infragistics.Win.UltraWinTree
+    Public Class Override
+        Inherits NodeOverride
+        Public Property HotTrackingNodeAppearance As New Appearance
+        Public Property BorderStyleNode As UIElementBorderStyle
+        Public Property MaxLabelHeight As Integer
+        Public Property NodeSpacingAfter As Integer
+        Public Property NodeSpacingBefore As Integer
+        Public Property ReserveImageSpace As DefaultableBoolean
+        Public Property SelectionType As SelectType
+        Public Property AllowAutoDragExpand As AllowAutoDragExpand
+        Public Property AllowCopy As DefaultableBoolean
+        Public Property AllowCut As DefaultableBoolean
+        Public Property AllowDelete As DefaultableBoolean
+        Public Property AllowPaste As DefaultableBoolean
+        Public Property CellClickAction As CellClickAction
+        Public Property LabelEdit As DefaultableBoolean
+        Public Property Multiline As DefaultableBoolean
+        Public Property ShowEditorButtons As ShowEditorButtons
+    End Class
+End Namespace

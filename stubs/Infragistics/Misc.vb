@@ -165,8 +165,6 @@ Namespace Infragistics.Win.Misc
 
     Public Class UltraButton
         Inherits Button
-        ''' <summary>Space around the text (Infragistics names it as a Size).</summary>
-        Public Shadows Property Padding As Size
         ''' <summary>Back colour as the designer writes it; an empty colour leaves the control's own.</summary>
         Public Property BackColorInternal As Color
             Get
@@ -214,6 +212,15 @@ Namespace Infragistics.Win.Misc
         Public Property TextRenderingMode As TextRenderingMode
         Public Property StyleSetName As String = ""
         Public Property Style As Style
+        ''' <summary>Space around the text and image, horizontal and vertical (set on the button's Padding).</summary>
+        Public Shadows Property Padding As Size
+            Get
+                Return New Size(MyBase.Padding.Left, MyBase.Padding.Top)
+            End Get
+            Set(value As Size)
+                MyBase.Padding = New Padding(value.Width, value.Height, value.Width, value.Height)
+            End Set
+        End Property
         Public Property PopupItem As Object
         Public Property UIElement As New UIElement
         Public Sub PerformClick2()

@@ -156,25 +156,6 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property ItemHeight As Integer
         Public Property Sort As Integer
     End Class
-    ''' <summary>Node settings the designer builds and assigns to the tree's Override.</summary>
-    Public Class Override
-        Inherits NodeOverride
-        Public Property AllowAutoDragExpand As AllowAutoDragExpand
-        Public Property AllowCopy As DefaultableBoolean
-        Public Property AllowCut As DefaultableBoolean
-        Public Property AllowDelete As DefaultableBoolean
-        Public Property AllowPaste As DefaultableBoolean
-        Public Property BorderStyleNode As UIElementBorderStyle
-        Public Property CellClickAction As CellClickAction
-        Public Property HotTrackingNodeAppearance As New Appearance
-        Public Property LabelEdit As DefaultableBoolean
-        Public Property Multiline As DefaultableBoolean
-        Public Property NodeSpacingAfter As Integer
-        Public Property NodeSpacingBefore As Integer
-        Public Property ReserveImageSpace As DefaultableBoolean
-        Public Property SelectionType As SelectType
-        Public Property ShowEditorButtons As ShowEditorButtons
-    End Class
 
     ''' <summary>A node: a TreeNode whose Name is its key.</summary>
     Public Class UltraTreeNode
@@ -257,6 +238,9 @@ Namespace Infragistics.Win.UltraWinTree
             End Get
         End Property
         Public Sub BringIntoView()
+            EnsureVisible()
+        End Sub
+        Public Sub BringIntoView(ByVal allowScrollingToTop As Boolean)
             EnsureVisible()
         End Sub
         ''' <summary>Edits the node's text in place; the tree allows it for this edit.</summary>
@@ -597,7 +581,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property SubItemAppearance As New Appearance
     End Class
     Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
-        Public Property Sorting As Sorting
+        Public Property ItemAppearance As New Appearance
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
         Public Property VisibleInTilesView As DefaultableBoolean
@@ -765,22 +749,28 @@ Namespace Infragistics.Win.UltraWinListView
     End Class
     Public Class SelectedItemsCollection
         Implements IEnumerable
-        Private ReadOnly _base As ListView.SelectedListViewItemCollection
-        Friend Sub New(b As ListView.SelectedListViewItemCollection)
-            _base = b
+        Private ReadOnly _owner As ListView
+        Friend Sub New(owner As ListView)
+            _owner = owner
         End Sub
+        ''' <summary>The items marked selected, also while the list has no window yet (a hidden panel).</summary>
+        Private Function Selected() As List(Of UltraListViewItem)
+            Return _owner.Items.Cast(Of ListViewItem).Where(Function(i) i.Selected).Cast(Of UltraListViewItem).ToList
+        End Function
         Default Public ReadOnly Property Item(index As Integer) As UltraListViewItem
             Get
-                Return CType(_base(index), UltraListViewItem)
+                Return Selected()(index)
             End Get
         End Property
         Public ReadOnly Property Count As Integer
             Get
-                Return _base.Count
+                Return Selected().Count
             End Get
         End Property
         Public Sub Clear()
-            _base.Clear()
+            For Each i In Selected()
+                i.Selected = False
+            Next
         End Sub
         Public Sub Add(item As UltraListViewItem)
             item.Selected = True
@@ -791,7 +781,7 @@ Namespace Infragistics.Win.UltraWinListView
             item.Selected = True
         End Sub
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _base.Cast(Of UltraListViewItem).ToList.GetEnumerator
+            Return Selected().GetEnumerator
         End Function
     End Class
 
@@ -800,8 +790,8 @@ Namespace Infragistics.Win.UltraWinListView
     Public Class ItemSelectionChangedEventArgs : Inherits EventArgs
         Public Sub New()
         End Sub
-        Public Sub New(selected As SelectedItemsCollection)
-            SelectedItems = selected
+        Public Sub New(selectedItems As SelectedItemsCollection)
+            Me.SelectedItems = selectedItems
         End Sub
         Public ReadOnly Property SelectedItems As SelectedItemsCollection
     End Class
@@ -870,7 +860,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Event ItemActivating As EventHandler(Of ItemActivatingEventArgs)
         Public Sub New()
             Items = New ItemsCollection(MyBase.Items)
-            SelectedItems = New SelectedItemsCollection(MyBase.SelectedItems)
+            SelectedItems = New SelectedItemsCollection(Me)
             MainColumn = New UltraListViewMainColumn With {.Key = "MainColumn", .Text = ""}
             AddHandler SubItemColumns.CollectionChanged, Sub() ShowColumns()
             HideSelection = False

@@ -249,19 +249,6 @@ Namespace Infragistics.Win.UltraWinToolbars
         End Sub
     End Class
 
-    Public Enum DropDownArrowStyle
-        [Default] = 0 : Standard : Segmented : None : DropDownButton
-    End Enum
-    ''' <summary>A tool that drops down a control of the form (ControlName).</summary>
-    Public Class PopupControlContainerTool
-        Inherits ToolBase
-        Public Sub New(key As String)
-            MyBase.New(key)
-        End Sub
-        Public Property ControlName As String
-        Public Property DropDownArrowStyle As DropDownArrowStyle
-    End Class
-
     Public Class LabelTool
         Inherits ToolBase
         Public Sub New(key As String)

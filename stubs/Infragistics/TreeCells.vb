@@ -1,5 +1,5 @@
 ' Stand-in for Infragistics (Infragistics.Win): event arguments of the tree's cells (trees with
-' column sets); grid group-by box and load styles, column scroll regions; scroll bar view styles.
+' column sets); grid group-by box and load styles, column scroll regions.
 
 Namespace Infragistics.Win.UltraWinTree
 
@@ -14,9 +14,6 @@ Namespace Infragistics.Win.UltraWinTree
     End Enum
     Public Enum LayoutSizing
         [Default] = 0 : None : Resizable : Synchronized
-    End Enum
-    Public Enum SelectType
-        [Default] = 0 : None : [Single] : Extended : ExtendedAutoDrag : SingleAutoDrag
     End Enum
     Public Enum AllowAutoDragExpand
         [Default] = 0 : None : ExpandOnDragHover : ExpandOnDragHoverWhenExpansionIndicatorVisible
@@ -36,17 +33,8 @@ Namespace Infragistics.Win.UltraWinTree
     Public Enum SortType
         [Default] = 0 : None : Ascending : Descending
     End Enum
-    Public Enum UpdateMode
-        [Default] = 0 : OnCellChange : OnCellChangeOrLostFocus : OnUpdate
-    End Enum
     Public Enum ViewStyle
         [Default] = 0 : Standard : OutlookExpress : FreeForm : Grid
-    End Enum
-    Public Enum Scrollbar
-        [Default] = 0 : None : Always : Both : Horizontal : Vertical
-    End Enum
-    Public Enum ShowExpansionIndicator
-        [Default] = 0 : Always : CheckOnDisplay : CheckOnExpand : Never : WhenChildrenNotVisible
     End Enum
 
     ''' <summary>Where a column sits in the node's row layout; kept, the tree shows no cell layout.</summary>
@@ -149,8 +137,3 @@ Namespace Infragistics.Win.UltraWinGrid
 
 End Namespace
 
-Namespace Infragistics.Win.UltraWinScrollBar
-    Public Enum ScrollBarViewStyle
-        [Default] = 0 : Standard : Office2007 : Office2010
-    End Enum
-End Namespace

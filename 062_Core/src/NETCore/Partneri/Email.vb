@@ -1,10 +1,9 @@
 Namespace NETCore.Partneri
 ''' <summary>
-''' E-maily partnera: co se mu posila s vydanymi doklady a dodacimi listy (SYSTEM_KONTAKTY_Emailing)
-''' a jeho e-mailove kontakty (SYSTEM_Kontakty_SeznamKontaktu).
+''' Emailove adresy partnera ze seznamu jeho kontaktu (SYSTEM_Kontakty_SeznamKontaktu):
+''' adresy e-shopu (typ kontaktu 424) a ostatni emailove adresy.
 ''' </summary>
 Public Class Email
-
     ''' <summary>Co se posila s jednim druhem dokladu.</summary>
     Public Class DocumentEmailing
         Public Property SendPDF As Boolean
@@ -44,25 +43,31 @@ Public Class Email
         Return r
     End Function
 
-    ''' <summary>E-mailove kontakty partnera (obsah kontaktu s @), podle adresy.</summary>
-    Public Shared Function GetPartnerOthersEmails(ByVal IDPartner As Integer) As SortedList(Of String, PartnerContactInfo)
-        Dim r As New SortedList(Of String, PartnerContactInfo)
-        Dim cm As New SqlCommand("SELECT ID, ObsahKontaktu, TypO, TypA, TypT FROM SYSTEM_Kontakty_SeznamKontaktu WHERE ID_Kontakt=@ID AND ObsahKontaktu LIKE '%@%'", Database.Connection)
-        Dim rd As SqlDataReader = Nothing
-        Try
-            cm.Parameters.AddWithValue("@ID", IDPartner)
-            rd = cm.ExecuteReader
-            While rd.Read
-                Dim adresa As String = Trim(rd("ObsahKontaktu") & "")
-                If r.ContainsKey(adresa) Then Continue While
-                r.Add(adresa, New PartnerContactInfo With {.GUID = CStr(rd("ID")), .IDPartner = IDPartner, .Content = adresa,
-                      .IsBussiness = Val(rd("TypO") & "") = 1, .IsAdministrative = Val(rd("TypA") & "") = 1, .IsTechnical = Val(rd("TypT") & "") = 1})
-            End While
-        Finally
-            Database.Close(rd, cm)
-        End Try
-        Return r
+    Friend Const TypEshopEmail As Integer = 424
+
+    Public Shared Function GetPartnerEshopEmails(ByVal IDPartner As Integer) As SortedList(Of String, PartnerContactInfo)
+        Return Read("TypKontaktuID = @Typ", IDPartner)
     End Function
 
+    Public Shared Function GetPartnerOthersEmails(ByVal IDPartner As Integer) As SortedList(Of String, PartnerContactInfo)
+        Return Read("TypKontaktuID <> @Typ AND ObsahKontaktu LIKE '%@%'", IDPartner)
+    End Function
+
+    Private Shared Function Read(ByVal Podminka As String, ByVal IDPartner As Integer) As SortedList(Of String, PartnerContactInfo)
+        Dim L As New SortedList(Of String, PartnerContactInfo)
+        Dim Cmd As New SqlCommand("SELECT ID, ObsahKontaktu FROM SYSTEM_Kontakty_SeznamKontaktu WITH (NOLOCK) WHERE KontaktID = @ID AND " & Podminka & " ORDER BY ID", NETCore.Database.Connection)
+        Cmd.Parameters.AddWithValue("@ID", IDPartner)
+        Cmd.Parameters.AddWithValue("@Typ", TypEshopEmail)
+        Dim R As SqlDataReader = Cmd.ExecuteReader
+        Try
+            While R.Read
+                L.Add(CStr(R("ID")), New PartnerContactInfo With {.GUID = CStr(R("ID")), .IDPartner = IDPartner, .Content = Trim(R("ObsahKontaktu") & "")})
+            End While
+        Finally
+            R.Close()
+            NETCore.Database.Close(Cmd)
+        End Try
+        Return L
+    End Function
 End Class
 End Namespace

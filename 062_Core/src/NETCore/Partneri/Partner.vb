@@ -754,7 +754,7 @@ Public Class Partner
 
     ''' <summary>Prida partnerovi kontakt (telefon, e-mail ...) typu IDTyp do SYSTEM_Kontakty_SeznamKontaktu.</summary>
     Public Shared Sub AddKontakt(ByVal ID As Integer, ByVal Kontakt As String, ByVal IDTyp As Integer)
-        Dim cm As New SqlCommand("INSERT INTO SYSTEM_Kontakty_SeznamKontaktu (ID_Kontakt, ID_Typ, ObsahKontaktu) VALUES (@ID, @Typ, @Kontakt)", Database.Connection)
+        Dim cm As New SqlCommand("INSERT INTO SYSTEM_Kontakty_SeznamKontaktu (KontaktID, TypKontaktuID, ObsahKontaktu) VALUES (@ID, @Typ, @Kontakt)", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", ID)
             cm.Parameters.AddWithValue("@Typ", IDTyp)

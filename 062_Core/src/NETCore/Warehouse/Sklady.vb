@@ -25,5 +25,16 @@ Public Class Sklady
         End Try
     End Function
 
+
+    ''' <summary>
+    ''' Zobrazeni stavu skladu v katalogu (e-shop, TecDoc): hlavnim skladem je sklad aktualni relace.
+    ''' </summary>
+    Public Shared ReadOnly Property EshopStockConfiguration As InterfaceDefinition.StockViewSetting
+        Get
+            Dim S As New InterfaceDefinition.StockViewSetting(True)
+            S.HlavniSkladID = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad
+            Return S
+        End Get
+    End Property
 End Class
 End Namespace
