@@ -281,6 +281,8 @@ CREATE TABLE SYSTEM_Kontakty_Cross (
     ID_Kontakt int NULL,
     ID_Produkt int NULL,
     Cizi_Kod nvarchar(100) NULL,
+    Cizi_Nazev nvarchar(255) NULL,
+    Cizi_Vyrobni nvarchar(100) NULL,
     Znacka nvarchar(100) NULL,
     Prefix nvarchar(50) NULL,
     Is_True int NULL,
@@ -422,6 +424,14 @@ CREATE TABLE PHONE_DialRequests (
     Number nvarchar(100) NULL,
     ID_Partner int NULL,
     ID_Uzivatel int NULL,
+    Datum datetime NULL
+)
+GO
+
+-- IP addresses the e-shop refuses (Eshop.BlackList; ctlShopVisits).
+CREATE TABLE SHOP_BlackList (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IPAdresa nvarchar(50) NULL,
     Datum datetime NULL
 )
 GO

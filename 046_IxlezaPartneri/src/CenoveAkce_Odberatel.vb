@@ -180,16 +180,16 @@ Public Class CenoveAkce_Odberatel
                 Select Case e.Tool.Key
                     Case "Unlock"
                         ' The list is reloaded so the Stav text shows the state just stored.
-                        set_StavAkce_Odberatel(CInt(Me.Grd.Selected.Rows.Item(0).Cells("ID").Value), Me.iIDOdberatel, StavAkce.Povoleno)
+                        StavAkce_Odberatel(CInt(Me.Grd.Selected.Rows.Item(0).Cells("ID").Value), Me.iIDOdberatel) = StavAkce.Povoleno
                         Nacist()
                         Set_Tlacitka()
                     Case "Lock"
-                        set_StavAkce_Odberatel(CInt(Me.Grd.Selected.Rows.Item(0).Cells("ID").Value), Me.iIDOdberatel, StavAkce.Zakazano)
+                        StavAkce_Odberatel(CInt(Me.Grd.Selected.Rows.Item(0).Cells("ID").Value), Me.iIDOdberatel) = StavAkce.Zakazano
                         Nacist()
                         Set_Tlacitka()
                     Case "Default"
                         ' -1 asks for the promotion's default state.
-                        set_StavAkce_Odberatel(CInt(Me.Grd.Selected.Rows.Item(0).Cells("ID").Value), Me.iIDOdberatel, -1)
+                        StavAkce_Odberatel(CInt(Me.Grd.Selected.Rows.Item(0).Cells("ID").Value), Me.iIDOdberatel) = -1
                         Nacist()
                         Set_Tlacitka()
                     Case "Refresh"
@@ -208,13 +208,13 @@ Public Class CenoveAkce_Odberatel
     End Sub
 
     Private Sub SetPovolit()
-        set_StavAkce_Odberatel(CInt(Me.Grd.Selected.Rows.Item(0).Cells("ID").Value), Me.iIDOdberatel, StavAkce.Povoleno)
+        StavAkce_Odberatel(CInt(Me.Grd.Selected.Rows.Item(0).Cells("ID").Value), Me.iIDOdberatel) = StavAkce.Povoleno
 
 
     End Sub
 
     Private Sub SetZakazat()
-        set_StavAkce_Odberatel(CInt(Me.Grd.Selected.Rows.Item(0).Cells("ID").Value), Me.iIDOdberatel, StavAkce.Zakazano)
+        StavAkce_Odberatel(CInt(Me.Grd.Selected.Rows.Item(0).Cells("ID").Value), Me.iIDOdberatel) = StavAkce.Zakazano
         Dim cmd As New Data.SqlClient.SqlCommand("DELETE SKLAD_Produkty_Akce_Odberatele WHERE ID=@ID", Core.NETCore.Database.Connection)
         cmd.Parameters.AddWithValue("@ID", Me.Grd.Selected.Rows.Item(0).Cells("IDD").Value)
         cmd.ExecuteNonQuery()

@@ -7,6 +7,8 @@ Public Class AX_Doklad
     Public Enum AXFormat
         Standard = 0
         Dodaci_list = 1
+        ' Jmeno, ktere uklada navrhar 046 (Karta_CRM).
+        BSP = Standard
     End Enum
 
     Friend WithEvents LblDoklad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

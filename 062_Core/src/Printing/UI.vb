@@ -154,5 +154,10 @@ Public Module UI
         End Using
     End Function
 
+    ''' <summary>Tiskovy dialog zaznamu ID jako modalni okno nad Owner (jako PrintDialog).</summary>
+    Public Function PrintDialogModal(ByVal ID_Skupina As Integer, ByVal ID As String, ByVal Titulek As String, ByVal Owner As Form, ByVal IDPartner As Integer) As Boolean
+        Return PrintDialog(ID_Skupina, ID, Titulek, Owner, IDPartner)
+    End Function
+
 End Module
 End Namespace

@@ -101,5 +101,23 @@ Public Class Minicross
                 "SELECT @P1, ID_Produkt, Cizi_Kod, Znacka, Prefix, Is_True, UnitPerPackage, BarCode, @P2, GETDATE() FROM SYSTEM_Kontakty_Cross WHERE ID=@P0", ID, IDDodavatel, CurrentConnection.mdCurrent.User.ID)
     End Sub
 
+    ''' <summary>
+    ''' Zalozi polozku minicrossu: kod, nazev a vyrobni cislo dodavatele IDDodavatel pro produkt
+    ''' IDProdukt, s overenim IsTrue, znackou, prefixem a mnozstvim v baleni. Vraci jeji ID.
+    ''' </summary>
+    Public Shared Function Add(ByVal IDDodavatel As Integer, ByVal IDProdukt As Integer, ByVal Kod As String, ByVal Nazev As String, ByVal Vyrobni As String, ByVal IsTrue As Integer, ByVal Znacka As String, ByVal Prefix As String, ByVal UnitPerPackage As Double) As Integer
+        Dim cm As New SqlCommand("INSERT INTO SYSTEM_Kontakty_Cross (ID_Kontakt, ID_Produkt, Cizi_Kod, Cizi_Nazev, Cizi_Vyrobni, Is_True, Znacka, Prefix, UnitPerPackage, IDUserCreated, DateCreated) " &
+                                 "VALUES (@P0, @P1, @P2, @P3, @P4, @P5, @P6, @P7, @P8, @P9, GETDATE()); SELECT SCOPE_IDENTITY()", Database.Connection)
+        Try
+            Dim Hodnoty() As Object = {IDDodavatel, IDProdukt, Kod & "", Nazev & "", Vyrobni & "", IsTrue, Znacka & "", Prefix & "", UnitPerPackage, CurrentConnection.mdCurrent.User.ID}
+            For i As Integer = 0 To Hodnoty.Length - 1
+                cm.Parameters.AddWithValue("@P" & i, Hodnoty(i))
+            Next
+            Return CInt(cm.ExecuteScalar)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
 End Class
 End Namespace
