@@ -1,0 +1,48 @@
+Namespace NETCore.Ceny
+''' <summary>
+''' Globalni cenove hladiny (GLOBAL_CenoveHladiny): nazev, sleva v procentech a referencni hladina.
+''' </summary>
+Public Class frmCenoveHladiny
+    Inherits SeznamTabulkyForm
+
+    Public Sub New()
+        MyBase.New("Cenové hladiny")
+        IxlezaCaption1.AddSearchColumn("Název", "Nazev")
+    End Sub
+
+    Protected Overrides Function Dotaz() As String
+        Return "SELECT ID, Nazev, SlevaProcenta, Referencni FROM GLOBAL_CenoveHladiny"
+    End Function
+
+    Protected Overrides ReadOnly Property Razeni As String
+        Get
+            Return "Nazev"
+        End Get
+    End Property
+
+    Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
+        Return New List(Of EditorZaznamu.Pole) From {
+            New EditorZaznamu.Pole("Nazev", "Název"),
+            New EditorZaznamu.Pole("SlevaProcenta", "Sleva %", EditorZaznamu.TypPole.Cislo),
+            New EditorZaznamu.Pole("Referencni", "Referenční", EditorZaznamu.TypPole.AnoNe)}
+    End Function
+
+    Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
+        If h("Nazev") Is DBNull.Value Then
+            Ixleza.Controls.UI.MsgboxTranslated("Není zadán název.", MsgBoxStyle.Exclamation, Me.Text, "")
+            Return False
+        End If
+        If ID = 0 Then
+            Prikaz("INSERT INTO GLOBAL_CenoveHladiny (Nazev, SlevaProcenta, Referencni) VALUES (@p0, @p1, @p2)", h("Nazev"), h("SlevaProcenta"), h("Referencni"))
+        Else
+            Prikaz("UPDATE GLOBAL_CenoveHladiny SET Nazev=@p0, SlevaProcenta=@p1, Referencni=@p2 WHERE ID=@p3", h("Nazev"), h("SlevaProcenta"), h("Referencni"), ID)
+        End If
+        Return True
+    End Function
+
+    Protected Overrides Sub Odstranit(ByVal ID As Integer)
+        Prikaz("DELETE FROM GLOBAL_CenoveHladiny WHERE ID=@p0", ID)
+    End Sub
+
+End Class
+End Namespace
