@@ -435,3 +435,7 @@ CREATE TABLE SHOP_BlackList (
     Datum datetime NULL
 )
 GO
+
+-- A product card's price lock (Produkt.Price_LockedCen; price imports skip locked cards).
+ALTER TABLE SKLAD_Produkty ADD Price_Locked int NULL
+GO
