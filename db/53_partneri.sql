@@ -208,8 +208,8 @@ GO
 CREATE TABLE UZIVATELE_Role_Sekce (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Role int NULL,
-    Sekce int NULL,
-    Moznost int NULL
+    ID_Sekce int NULL,
+    ID_Volba int NULL
 )
 GO
 

@@ -127,7 +127,7 @@ Public Class DopravaTests
 
     <Fact>
     Public Sub NAKLISTY_NewLoadingListIsFoundInTheList()
-        Dim Posledni = CInt(Value("SELECT Posledni FROM DOKLADY_CiselneRady WHERE DocumentType=800001"))
+        Dim Posledni = CInt(Value("SELECT Posledni FROM DOKLADY_CiselneRady WHERE DruhDokladu=800001"))
         Using F = Open()
             Dim Row = Add(F, "Brno")
             Assert.Equal("NL" & (Posledni + 1).ToString("000000"), Row.Cells("Cislo").Value)

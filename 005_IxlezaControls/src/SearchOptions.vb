@@ -34,6 +34,7 @@ Public Enum SearchOptions
     InHeader = StartWith
     DateRange = StartWith
     OptionsToolsFilter = StartWith
+    ACTUAL = StartWith
     ' Names the parts' designers store for their default search mode (StartWith, the first).
     [Default] = StartWith
     None = StartWith

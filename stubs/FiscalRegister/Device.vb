@@ -57,7 +57,7 @@ Public Class Device
             ' Stopped.
         Catch ex As ObjectDisposedException
         Catch ex As InvalidOperationException
-            ' Stopped between two accepts (Mono: not listening).
+            ' Stopped before the first accept.
         End Try
     End Sub
 

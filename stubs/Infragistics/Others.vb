@@ -459,6 +459,12 @@ Namespace Infragistics.Win.UltraWinTree
             MyBase.OnAfterExpand(e)
             RaiseEvent AfterExpand(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
         End Sub
+        ''' <summary>Raised when the user starts dragging the selected node.</summary>
+        Public Event SelectionDragStart As EventHandler
+        Protected Overrides Sub OnItemDrag(e As ItemDragEventArgs)
+            MyBase.OnItemDrag(e)
+            RaiseEvent SelectionDragStart(Me, EventArgs.Empty)
+        End Sub
         ''' <summary>The selected node, or none.</summary>
         Public ReadOnly Property SelectedNodes As List(Of UltraTreeNode)
             Get
@@ -844,7 +850,6 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property ImageSize As Size
         Public Property AutoFitColumns As Integer
         Public Property ItemSize As Size
-        Public Property SubItemsVisibleByDefault As Boolean = True
     End Class
 
     ''' <summary>List view on a ListView; the main column and the sub-item columns are its columns.</summary>

@@ -221,71 +221,76 @@ Public Class User
 #End Region
 
 #Region "Role"
-    ''' <summary>Oblast aplikace, pro kterou role uzivatele urcuje, ktera data vidi (RoleOption).</summary>
+    ''' <summary>Sekce, pro ktere role urcuje, ktere zaznamy uzivatel vidi.</summary>
     Public Enum RoleSectionFilter
-        CRM_KonktaktyJednani = 1
-        Coll_Companies = 2
-        FilterBonusPoints = 3
-        Kontakty = 4
-        Partneri = 5
-        Provozovny = 6
-        ktCRM = 7
-        Licence = 8
+        Prevody_mezi_sklady = 1
+        ' Sekce a volby, jak je jmenuje cast Partneri (046).
+        CRM_KonktaktyJednani = 2
+        Coll_Companies = 3
+        FilterBonusPoints = 4
+        Kontakty = 5
+        Partneri = 6
+        Provozovny = 7
+        ktCRM = 8
+        Licence = 9
     End Enum
 
-    ''' <summary>
-    ''' Co uzivatel v oblasti vidi (UZIVATELE_Role_Sekce.Moznost). 0 = vse (bez omezeni), tez bez
-    ''' nastaveni; ostatni hodnoty omezuji data podle vlastnika, strediska ci skladu.
-    ''' </summary>
+    ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
     Public Enum RoleSectionOption
-        AccessAll = 0
-        AccessToEverything = 0
-        Administrator = 0
-        DataCentrala = 0
-        NeoverovatPrideleneStredisko = 0
-        NeoverovatVlastni = 0
-        OverovatVse = 0
-        VidiVse = 0
-        Vse = 0
-        AccesOwnerOffice = 1
-        AccessDepartment = 2
-        AccessDepartmentAndSubordinated = 3
-        AccessDepartmentOwned = 4
-        AccessDepartmentOwnedAndSubordinated = 5
-        AccessMyStore = 6
-        AccessMyStoreAndSubstores = 7
-        AccessOwnOnly = 8
-        AccessStoreAndSubstoresInStore = 9
-        DataStrediska = 10
-        DataStrediskaSPripojenymi = 11
-        DataVLastnich = 12
-        DenySection = 13
-        IDRegionu = 14
-        IDStredisko = 15
-        IDStrediskoAcPripojena = 16
-        IDStrediskoCentra = 17
-        IDStrediskoCentraAcPripojena = 18
-        Oboreni = 19
-        OverovatVse_PripojenaStrediska = 20
-        OverovatVse_VlastniPripojenaStrediska = 21
-        OverovatVse_VlastniStredisko = 22
-        OwnAndConnectedStore = 23
-        OwnCustomers = 24
-        OwnStore = 25
-        PrihlaseneStredisko_ExtUser = 26
-        PrihlaseneStredisko_VsechnyVidi = 27
-        PSStoreAndConnectedStore = 28
-        PSStoreAndConnectedStore_2 = 29
-        Stredisko_ExtUser = 30
-        Stredisko_VsechnyVidi = 31
-        UzivateleStrediska = 32
-        UzivateleStrediskaSPripojenymi = 33
-        StrediskoSkupinaOwned = 34
-        StrediskoSkupina = 35
-        SameUser = 36
-        SameStredisko = 37
-        OwnStredisko = 38
-        Admin = 0
+        Plny_pristup = 0
+        Omezene_jen_sklady = 1
+        Omezene_jen_vlastni = 2
+        Omezeni_vlastni_nebo_sklad = 3
+        Zakazano = 4
+        ' Volby, jak je jmenuje cast Partneri (046): vse = plny pristup, ostatni za volbami vyse.
+        AccessAll = Plny_pristup
+        AccessToEverything = Plny_pristup
+        Administrator = Plny_pristup
+        DataCentrala = Plny_pristup
+        NeoverovatPrideleneStredisko = Plny_pristup
+        NeoverovatVlastni = Plny_pristup
+        OverovatVse = Plny_pristup
+        VidiVse = Plny_pristup
+        Vse = Plny_pristup
+        AccesOwnerOffice = 5
+        AccessDepartment = 6
+        AccessDepartmentAndSubordinated = 7
+        AccessDepartmentOwned = 8
+        AccessDepartmentOwnedAndSubordinated = 9
+        AccessMyStore = 10
+        AccessMyStoreAndSubstores = 11
+        AccessOwnOnly = 12
+        AccessStoreAndSubstoresInStore = 13
+        DataStrediska = 14
+        DataStrediskaSPripojenymi = 15
+        DataVLastnich = 16
+        DenySection = Zakazano
+        IDRegionu = 18
+        IDStredisko = 19
+        IDStrediskoAcPripojena = 20
+        IDStrediskoCentra = 21
+        IDStrediskoCentraAcPripojena = 22
+        Oboreni = 23
+        OverovatVse_PripojenaStrediska = 24
+        OverovatVse_VlastniPripojenaStrediska = 25
+        OverovatVse_VlastniStredisko = 26
+        OwnAndConnectedStore = 27
+        OwnCustomers = 28
+        OwnStore = 29
+        PrihlaseneStredisko_ExtUser = 30
+        PrihlaseneStredisko_VsechnyVidi = 31
+        PSStoreAndConnectedStore = 32
+        PSStoreAndConnectedStore_2 = 33
+        Stredisko_ExtUser = 34
+        Stredisko_VsechnyVidi = 35
+        UzivateleStrediska = 36
+        UzivateleStrediskaSPripojenymi = 37
+        StrediskoSkupinaOwned = 38
+        StrediskoSkupina = 39
+        SameUser = 40
+        SameStredisko = 41
+        OwnStredisko = 42
+        Admin = Plny_pristup
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>
@@ -294,25 +299,28 @@ Public Class User
         Public HideBuyPrice As Boolean
     End Structure
 
-    ''' <summary>Role uzivatele (UZIVATELE.ID_Role); -1, kdyz zadnou nema.</summary>
+    ''' <summary>Role uzivatele (UZIVATELE.ID_Role); -1, kdyz nema zadnou.</summary>
     Public Shared Function IDRole(ByVal IDUser As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT ID_Role FROM UZIVATELE WHERE ID=@ID", Database.Connection)
+        Dim cm As New SqlCommand("SELECT isnull(ID_Role,-1) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", IDUser)
-            Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
-            Return If(v > 0, v, -1)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
         Finally
             Database.Close(cm)
         End Try
     End Function
 
-    ''' <summary>Moznost role uzivatele pro oblast Sekce; bez role nebo bez nastaveni Vse (0).</summary>
+    ''' <summary>Volba role uzivatele v sekci (UZIVATELE_Role_Sekce); bez zaznamu plny pristup.</summary>
     Public Shared Function RoleOption(ByVal IDUser As Integer, ByVal Sekce As RoleSectionFilter) As RoleSectionOption
-        Dim cm As New SqlCommand("SELECT S.Moznost FROM UZIVATELE_Role_Sekce S INNER JOIN UZIVATELE U ON U.ID_Role=S.ID_Role WHERE U.ID=@ID AND S.Sekce=@Sekce", Database.Connection)
+        Dim cm As New SqlCommand("SELECT ID_Volba FROM UZIVATELE_Role_Sekce WHERE ID_Role=@Role AND ID_Sekce=@Sekce", Database.Connection)
         Try
-            cm.Parameters.AddWithValue("@ID", IDUser)
+            cm.Parameters.AddWithValue("@Role", IDRole(IDUser))
             cm.Parameters.AddWithValue("@Sekce", CInt(Sekce))
-            Return CType(CInt(Val(cm.ExecuteScalar & "")), RoleSectionOption)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return RoleSectionOption.Plny_pristup
+            Return CType(CInt(v), RoleSectionOption)
         Finally
             Database.Close(cm)
         End Try
@@ -335,6 +343,19 @@ Public Class User
         End Try
         Return r
     End Function
+
+    ''' <summary>True, kdyz prihlaseny uzivatel vidi vsechna strediska (UZIVATELE.set_VsechnaStrediska=1).</summary>
+    Public Shared ReadOnly Property ZobrazitVsechnaStrediska As Boolean
+        Get
+            Dim cm As New SqlCommand("SELECT count(*) FROM UZIVATELE WHERE ID=@ID AND isnull(set_VsechnaStrediska,0)=1", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", CurrentConnection.mdCurrent.User.ID)
+                Return CInt(cm.ExecuteScalar) > 0
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+    End Property
 #End Region
 
 End Class

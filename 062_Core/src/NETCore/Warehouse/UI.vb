@@ -1,12 +1,15 @@
 Namespace NETCore.Warehouse
 ''' <summary>
-''' Vyber skladu v seznamech (PROVOZOVNY_CIS_Sklady).
+''' Seznamy skladu (PROVOZOVNY_CIS_Sklady) a druhu prijmu a vydeje (DOKLADY_CIS_Druh_Prijmu,
+''' DOKLADY_CIS_Druh_Vydeje) pro formulare.
 ''' </summary>
 Public Class UI
 
-    ''' <summary>Co seznam skladu ukaze a vybere.</summary>
+    ''' <summary>Volby seznamu skladu: vybrany sklad a omezeni na stredisko (-1 vsechna).</summary>
     Public Class WarehouseListOptions
         Public Property SelectID As Integer = -1
+        Public Property IDStredisko As Integer = -1
+        ''' <summary>S NullValue je na zacatku polozka -1 s textem NullText.</summary>
         Public Property NullValue As Boolean = False
         Public Property NullText As String = ""
         ''' <summary>Jen hlavni sklady (bez nadrazeneho skladu).</summary>
@@ -14,21 +17,37 @@ Public Class UI
         Public Property Checked As Boolean = False
     End Class
 
+    ''' <summary>
+    ''' Naplni seznam nearchivovanymi sklady ("cislo - nazev"), s IDStredisko jen sklady strediska,
+    ''' a vybere SelectID (jinak prvni).
+    ''' </summary>
     Public Shared Sub SeznamSkladu(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, Optional ByVal Options As WarehouseListOptions = Nothing)
         If Options Is Nothing Then Options = New WarehouseListOptions
-        Cbo.Items.Clear()
-        If Options.NullValue Then Cbo.Items.Add(-1, Options.NullText)
-        Dim cm As New SqlCommand("SELECT ID, Number, Name FROM PROVOZOVNY_CIS_Sklady" & If(Options.JenHlavni, " WHERE isnull(ID_Parent,-1)<1", "") & " ORDER BY Number, Name", Database.Connection)
-        Dim rd As SqlDataReader = Nothing
+        Dim cm As New SqlCommand("SELECT ID, isnull(Number,'') + ' - ' + isnull(Name,'') as Nazev FROM PROVOZOVNY_CIS_Sklady WHERE isnull(Archivace,0)=0 AND (@Stredisko<1 OR ID_Stredisko=@Stredisko) ORDER BY Number, ID", Database.Connection)
+        Dim Polozky As New List(Of KeyValuePair(Of Integer, String))
+        If Options.NullValue Then Polozky.Add(New KeyValuePair(Of Integer, String)(-1, Options.NullText))
+        If Options.JenHlavni Then cm.CommandText = cm.CommandText.Replace("WHERE isnull(Archivace,0)=0", "WHERE isnull(Archivace,0)=0 AND isnull(ID_Parent,-1)<1")
         Try
-            rd = cm.ExecuteReader
-            While rd.Read
-                Cbo.Items.Add(CInt(rd("ID")), Trim(Trim(rd("Number") & "") & " " & Trim(rd("Name") & "")))
-            End While
+            cm.Parameters.AddWithValue("@Stredisko", Options.IDStredisko)
+            Using rd As SqlDataReader = cm.ExecuteReader
+                While rd.Read
+                    Polozky.Add(New KeyValuePair(Of Integer, String)(CInt(rd("ID")), Trim(rd("Nazev") & "")))
+                End While
+            End Using
         Finally
-            Database.Close(rd, cm)
+            Database.Close(cm)
         End Try
-        Cbo.Value = Options.SelectID
+        Ciselniky.UI.FillCombo(Cbo, Polozky, Options.SelectID)
+    End Sub
+
+    ''' <summary>Naplni seznam druhy vydeje a vybere Selected.</summary>
+    Public Shared Sub FillListOfDruhVydeje(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer, ByVal AddEmpty As Boolean)
+        Ciselniky.UI.FillTable("DOKLADY_CIS_Druh_Vydeje", Cbo, Selected, AddEmpty)
+    End Sub
+
+    ''' <summary>Naplni seznam druhy prijmu a vybere Selected.</summary>
+    Public Shared Sub FillListOfDruhPrijmu(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer, ByVal AddEmpty As Boolean)
+        Ciselniky.UI.FillTable("DOKLADY_CIS_Druh_Prijmu", Cbo, Selected, AddEmpty)
     End Sub
 
 End Class
