@@ -25,8 +25,8 @@ GO
 
 -- The partner's currency (prices in the result grid are shown in it); a supplier's priority,
 -- hiding when out of stock and short name in the shop.
+-- (ID_Mena is added in 53_partneri.sql.)
 ALTER TABLE SYSTEM_KONTAKTY ADD
-    ID_Mena int NULL,
     JeDodavatel_Priorita int NULL,
     JeDodavatel_SkrytKdyzNeni_Eshop int NULL,
     JeDodavatel_ZkratkaEshop nvarchar(20) NULL
@@ -51,13 +51,8 @@ CREATE TABLE GLOBAL_DPH_Sazby (
 )
 GO
 
--- Stock that suppliers report per group.
-CREATE TABLE SYSTEM_Kontakty_Dodavatele_StavSkladu (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Skupina int NULL,
-    ID_Produkt int NULL,
-    MJ_Skladem float NULL
-)
+-- Stock that suppliers report per group (table in 53_partneri.sql).
+ALTER TABLE SYSTEM_Kontakty_Dodavatele_StavSkladu ADD ID_Skupina int NULL
 GO
 
 -- The customer's basket (ID_Objednavka -1: not yet ordered).
@@ -71,14 +66,7 @@ CREATE TABLE SHOP_Basket (
 )
 GO
 
--- A partner's contacts (TypKontaktuID 424: e-shop e-mail; Core's Partneri.Email).
-CREATE TABLE SYSTEM_Kontakty_SeznamKontaktu (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    KontaktID int NULL,
-    TypKontaktuID int NULL,
-    ObsahKontaktu nvarchar(255) NULL
-)
-GO
+-- A partner's contacts (SYSTEM_Kontakty_SeznamKontaktu): table in 53_partneri.sql.
 
 -- Searches of the shop's customers (TecDocSearchEngine.SearchHistory2) and their saved vehicles.
 CREATE TABLE SHOP_SearchHistory (

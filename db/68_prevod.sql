@@ -116,18 +116,10 @@ ALTER TABLE DOKLADY_Polozky ADD
     Cena_MJ_Nakupni float NULL
 GO
 
--- A user's role and what the role lets him see in a section (User.RoleOption).
+-- A user's role and what the role lets him see in a section (User.RoleOption): UZIVATELE.ID_Role
+-- and UZIVATELE_Role_Sekce are in 53_partneri.sql.
 ALTER TABLE UZIVATELE ADD
-    ID_Role int NULL,
     set_VsechnaStrediska int NULL
-GO
-
-CREATE TABLE UZIVATELE_Role_Sekce (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Role int NULL,
-    ID_Sekce int NULL,
-    ID_Volba int NULL
-)
 GO
 
 -- Production orders (FLVyroba): the product (group), quantity and unit price, state (Valid).

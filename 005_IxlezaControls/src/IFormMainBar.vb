@@ -883,6 +883,25 @@ Public Class IFormMainBar
         StartMonth = CurrentMonth
         CurrentYear = ThisYear
         Month = LastMonth
+        ' Names the parts' designers store: no preset range (0), or the ranges above.
+        None = 0
+        srNone = 0
+        NoDateFilter = 0
+        DontChange = 0
+        DefaultValue = 0
+        Manualni = 0
+        OpenEnd = 0
+        ThisDay = 1
+        Day = 1
+        IncludingToday = 1
+        Week = 2
+        OneWeek = 2
+        SevenDays = 2
+        NextMonth = 3
+        MonthBeginning = 20
+        CurrenMonth = 20
+        Ytd = 21
+        markYear = 21
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -35,4 +35,25 @@ Public Enum SearchOptions
     DateRange = StartWith
     OptionsToolsFilter = StartWith
     ACTUAL = StartWith
+    ' Names the parts' designers store for their default search mode (StartWith, the first).
+    [Default] = StartWith
+    None = StartWith
+    [Nothing] = StartWith
+    Empty = StartWith
+    Normal = StartWith
+    Classic = StartWith
+    Simple = StartWith
+    Search = StartWith
+    SearchAll = StartWith
+    SearchAtBegin = StartWith
+    SearchName = StartWith
+    Code = StartWith
+    CisloDokladu = StartWith
+    Bez_ohraniceni = StartWith
+    [Or] = StartWith
+    NumericStringRegExp = StartWith
+    EntryByWord = Contains
+    Contained = Contains
+    scoClearBeforeSearch = StartWith
+    [Equals] = Exact
 End Enum

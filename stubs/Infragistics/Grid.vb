@@ -276,6 +276,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property BandLabelAppearance As New Appearance
         Public Property PromptAppearance As New Appearance
         Public Property BorderStyle As UIElementBorderStyle
+        Public Property ButtonBorderStyle As UIElementBorderStyle
+        Public Property Style As GroupByBoxStyle
     End Class
 
     ''' <summary>Layout of the grid: its bands and the settings for all of them.</summary>
@@ -288,6 +290,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property SplitterBarVerticalAppearance As New Appearance
         Public Property UseFixedHeaders As Boolean
         Public ReadOnly Grid As UltraGrid
+        ''' <summary>Column scroll regions of the designer; the grid scrolls as one region.</summary>
+        Public ReadOnly Property ColScrollRegions As New List(Of ColScrollRegion)
         Friend Sub New(grid As UltraGrid)
             Me.Grid = grid
             Bands = New BandsCollection(Me)
@@ -349,6 +353,9 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property LoadStyle As Integer
         Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType)
             Grid.AutoResizeColumns(If(includeHeader, DataGridViewAutoSizeColumnsMode.AllCells, DataGridViewAutoSizeColumnsMode.DisplayedCellsExceptHeader))
+        End Sub
+        Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType, includeSummaries As Boolean)
+            PerformAutoResizeColumns(includeHeader, type)
         End Sub
         Public Sub Reset()
         End Sub
@@ -424,6 +431,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property ParentIndex As Integer
         Public Layout As UltraGridLayout
         Friend Bound As Boolean
+        Public Property GroupHeaderLines As Integer = 1
         ''' <summary>Fits the shown columns to their content.</summary>
         Public Sub PerformAutoResizeColumns(sizeHiddenColumns As Boolean, type As PerformAutoSizeType)
             If Layout IsNot Nothing AndAlso Index = 0 Then Layout.Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
@@ -460,6 +468,13 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub New(band As UltraGridBand)
             _band = band
         End Sub
+        ''' <summary>Sorts the bound rows again by the sort columns.</summary>
+        Public Sub RefreshSort(ByVal RegroupRows As Boolean)
+            ApplySort()
+        End Sub
+        Public Overloads Function Add(key As String, descending As Boolean) As UltraGridColumn
+            Return Add(key, descending, False)
+        End Function
         Public Overloads Function Add(key As String, descending As Boolean, groupBy As Boolean) As UltraGridColumn
             If Not _band.Columns.Exists(key) Then _band.Columns.Add(New UltraGridColumn(key))
             Dim col = _band.Columns(key)
@@ -576,9 +591,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property PreferredCellSize As Size
         Public Property PreferredLabelSize As Size
         Public Property LabelPosition As Integer
-        Public Property AllowCellSizing As RowLayoutSizing
         Public Property MinimumCellSize As Size
         Public Property MinimumLabelSize As Size
+        Public Property AllowCellSizing As RowLayoutSizing
+        Public Property AllowLabelSizing As RowLayoutSizing
     End Class
 
     ''' <summary>A column of a band; its settings go onto the DataGridView column that shows it.</summary>
@@ -619,6 +635,10 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Public Sub New(key As String, index As Integer, ByVal b As Boolean)
             Me.New(key)
+        End Sub
+        Public Sub New(key As String, index As Integer, valueList As Object, sortIndex As Integer, sortIndicator As SortIndicator, hidden As Boolean)
+            Me.New(key)
+            Me.SortIndicator = sortIndicator
         End Sub
         Public Property Key As String
         Public Property Index As Integer
@@ -741,6 +761,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub New(row As UltraGridRow, column As UltraGridColumn)
             Row_ = row : Column_ = column
         End Sub
+        Public Property ButtonAppearance As New Appearance
         Private ReadOnly Property Shown As DataGridViewCell
             Get
                 If Column_.Shown Is Nothing OrElse Column_.Shown.DataGridView Is Nothing Then Return Nothing
@@ -940,6 +961,17 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Not Shown.IsNewRow
             End Get
         End Property
+        ''' <summary>Rows here belong to one band with no parent rows.</summary>
+        Public ReadOnly Property HasParent As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+        Public Sub ExpandAncestors()
+        End Sub
+        ''' <summary>The bound view keeps its sort, so the row already stands at its sorted place.</summary>
+        Public Sub RefreshSortPosition()
+        End Sub
         Public ReadOnly Property IsGroupByRow As Boolean
             Get
                 Return False

@@ -27,6 +27,7 @@ End Namespace
 Namespace Infragistics.Win.UltraWinListView
     Public Enum Sorting
         None = 0 : Ascending : Descending
+        [Default] = None
     End Enum
     Public Module GroupsCollectionExtensions
         ''' <summary>True when the list has a group with this key.</summary>

@@ -183,6 +183,13 @@ Namespace Infragistics.Win.UltraWinTree
         Public ReadOnly Property Override As New NodeOverride
         Public ReadOnly Property LeftImages As New List(Of Object)
         Public ReadOnly Property Cells As New Dictionary(Of String, Object)
+        Public Sub SetCellValue(column As UltraTreeNodeColumn, value As Object)
+            Cells(column.Key) = value
+        End Sub
+        ''' <summary>Repaints the tree that shows the node.</summary>
+        Public Sub Update()
+            If TreeView IsNot Nothing Then TreeView.Invalidate()
+        End Sub
         Public Property DataKey As Object
         Public Property Visible As Boolean = True
         Public Property Enabled As Boolean = True
@@ -345,6 +352,15 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property Visible As Boolean = True
         Public Property DataType As Type
         Public Property Width As Integer
+        Public ReadOnly Property LayoutInfo As New UltraTreeNodeColumnLayoutInfo
+        ''' <summary>Cells are not edited in place here: the editor and edit settings are kept only.</summary>
+        Public Property EditorComponent As Object
+        Public Property AllowCellEdit As AllowCellEdit
+        Public Property ButtonDisplayStyle As ButtonDisplayStyle
+        Public Property CellAppearance As New Appearance
+        Public Property HeaderAppearance As New Appearance
+        Public Property Format As String = ""
+        Public Property AutoSizeMode As ColumnAutoSizeMode
     End Class
     Public Class TreeColumnsCollection
         Inherits KeyedItems(Of UltraTreeNodeColumn)
@@ -379,11 +395,17 @@ Namespace Infragistics.Win.UltraWinTree
     End Class
     Public Class UltraTreeColumnSet
         Public Property Key As String = ""
+        Public Property BorderStyleCell As UIElementBorderStyle
+        Public Property CellAppearance As New Appearance
+        Public Property CellWrapText As DefaultableBoolean
         Public ReadOnly Property Columns As New TreeColumnsCollection
     End Class
     Public Class UltraTreeColumnSettings
         Public Property RootColumnSet As New UltraTreeColumnSet
         Public Property AutoFitColumns As Integer
+        Public Property CellAppearance As New Appearance
+        Public Property CellWrapText As DefaultableBoolean
+        Public Property HeaderStyle As HeaderStyle
     End Class
     Public Class UltraTreeNodeColumnHeaderUIElement
         Inherits UIElement
@@ -421,7 +443,18 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows Event AfterSelect As EventHandler(Of SelectEventArgs)
         Public Shadows Event BeforeExpand As EventHandler(Of CancelableNodeEventArgs)
         Public Shadows Event AfterLabelEdit As EventHandler(Of NodeEventArgs)
+        Public Shadows Event AfterCheck As EventHandler(Of NodeEventArgs)
         Public Shadows Event AfterExpand As EventHandler(Of NodeEventArgs)
+        ''' <summary>Cell events of trees with column sets: node cells are not edited in place here.</summary>
+        Public Event AfterNodeUpdate As EventHandler(Of NodeEventArgs)
+        Public Event BeforeCellEnterEditMode As EventHandler(Of BeforeCellEnterEditModeEventArgs)
+        Public Event BeforeCellExitEditMode As EventHandler(Of BeforeCellExitEditModeEventArgs)
+        Public Event AfterCellExitEditMode As EventHandler(Of AfterCellExitEditModeEventArgs)
+        Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
+        Protected Overrides Sub OnAfterCheck(e As TreeViewEventArgs)
+            MyBase.OnAfterCheck(e)
+            RaiseEvent AfterCheck(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
+        End Sub
         Protected Overrides Sub OnAfterExpand(e As TreeViewEventArgs)
             MyBase.OnAfterExpand(e)
             RaiseEvent AfterExpand(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
@@ -557,6 +590,8 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property ItemAppearance As New Appearance
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
+        Public Property VisibleInTilesView As DefaultableBoolean
+        Public Property VisiblePositionInTilesView As Integer
         Public Sub New()
         End Sub
         Public Property VisibleInDetailsView As DefaultableBoolean
@@ -642,6 +677,9 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub New(value As Object, subItems As Object())
             Me.New()
             Me.Value = value
+        End Sub
+        Public Sub New(value As Object, subItems As Object(), appearance As Appearance)
+            Me.New(value, subItems)
         End Sub
         ''' <summary>An item with its key; the key is also its text until Value is set.</summary>
         Public Sub New(key As String)
@@ -743,6 +781,11 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub Add(item As UltraListViewItem)
             item.Selected = True
         End Sub
+        ''' <summary>Selects the item; with clearExistingSelection the others are unselected first.</summary>
+        Public Sub Add(item As UltraListViewItem, clearExistingSelection As Boolean)
+            If clearExistingSelection Then Clear()
+            item.Selected = True
+        End Sub
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return Selected().GetEnumerator
         End Function
@@ -786,6 +829,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property SelectedAppearance As New Appearance
         Public Property HotTrackingAppearance As New Appearance
         Public Property DefaultImage As Image
+        Public Property AllowEdit As DefaultableBoolean
     End Class
     Public Class ViewSettingsDetails
         Friend Owner As ListView
@@ -805,6 +849,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property ColumnHeaderStyle As HeaderStyle
         Public Property ImageSize As Size
         Public Property AutoFitColumns As Integer
+        Public Property ItemSize As Size
     End Class
 
     ''' <summary>List view on a ListView; the main column and the sub-item columns are its columns.</summary>
@@ -1022,8 +1067,15 @@ Namespace Infragistics.Win.UltraActivityIndicator
         Public Sub Start()
             AnimationEnabled = True
         End Sub
+        ''' <summary>Starts the animation; resetPosition is accepted (the marquee restarts by itself).</summary>
+        Public Sub Start(resetPosition As Boolean)
+            Start()
+        End Sub
         Public Sub [Stop]()
             AnimationEnabled = False
+        End Sub
+        Public Sub [Stop](resetPosition As Boolean)
+            [Stop]()
         End Sub
     End Class
 End Namespace

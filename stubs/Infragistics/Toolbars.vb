@@ -358,6 +358,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Property ToolAppearance As New Appearance
         Public Property SideStripAppearance As New Appearance
         Public Property SideStripText As String
+        Public Property SideStripImagePadding As Integer
     End Class
 
     Public Class ComboBoxTool
@@ -455,6 +456,7 @@ Namespace Infragistics.Win.UltraWinToolbars
             MyBase.New(key)
         End Sub
         Public Property Control As Control
+        Public Property CanSetWidth As Boolean
         ''' <summary>Name of the form's control that the tool shows when Control is not set.</summary>
         Public Property ControlName As String
         Friend Overrides Function MakeItem(inMenu As Boolean) As ToolStripItem
@@ -729,6 +731,19 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Event MouseLeaveElement As EventHandler(Of UIElementEventArgs)
 
         Friend ReadOnly DockAreas As New List(Of UltraToolbarsDockArea)
+        Private _visible As Boolean = True
+        ''' <summary>Shows or hides the dock areas that hold the manager's toolbars.</summary>
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value
+                For Each a In DockAreas
+                    a.Visible = value
+                Next
+            End Set
+        End Property
         Private _suspended As Boolean
 
         Public Sub New()

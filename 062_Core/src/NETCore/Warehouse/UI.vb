@@ -9,6 +9,12 @@ Public Class UI
     Public Class WarehouseListOptions
         Public Property SelectID As Integer = -1
         Public Property IDStredisko As Integer = -1
+        ''' <summary>S NullValue je na zacatku polozka -1 s textem NullText.</summary>
+        Public Property NullValue As Boolean = False
+        Public Property NullText As String = ""
+        ''' <summary>Jen hlavni sklady (bez nadrazeneho skladu).</summary>
+        Public Property JenHlavni As Boolean = False
+        Public Property Checked As Boolean = False
     End Class
 
     ''' <summary>
@@ -19,6 +25,8 @@ Public Class UI
         If Options Is Nothing Then Options = New WarehouseListOptions
         Dim cm As New SqlCommand("SELECT ID, isnull(Number,'') + ' - ' + isnull(Name,'') as Nazev FROM PROVOZOVNY_CIS_Sklady WHERE isnull(Archivace,0)=0 AND (@Stredisko<1 OR ID_Stredisko=@Stredisko) ORDER BY Number, ID", Database.Connection)
         Dim Polozky As New List(Of KeyValuePair(Of Integer, String))
+        If Options.NullValue Then Polozky.Add(New KeyValuePair(Of Integer, String)(-1, Options.NullText))
+        If Options.JenHlavni Then cm.CommandText = cm.CommandText.Replace("WHERE isnull(Archivace,0)=0", "WHERE isnull(Archivace,0)=0 AND isnull(ID_Parent,-1)<1")
         Try
             cm.Parameters.AddWithValue("@Stredisko", Options.IDStredisko)
             Using rd As SqlDataReader = cm.ExecuteReader

@@ -5,5 +5,9 @@ Namespace NETCore.Payments.Enums
 Public Enum PaymentTypes
     ''' <summary>Hotove.</summary>
     Cash = 1
+    All = -1
+    Hotove = 1
+    BankTransfer = 2
+    DopravniSluzba = 3
 End Enum
 End Namespace
