@@ -279,6 +279,11 @@ Namespace Infragistics.Win.UltraWinGrid
         [Default] = 0
         Immediate
     End Enum
+    Public Enum ViewStyle
+        [Default] = 0
+        SingleBand
+        MultiBand
+    End Enum
     Public Enum ViewStyleBand
         [Default] = 0
         Horizontal

@@ -134,5 +134,25 @@ Public Module UI
         If SelectFirst AndAlso Combo.Items.Count > 0 Then Combo.SelectedIndex = 0
     End Sub
 
+    ''' <summary>
+    ''' Modalni tiskovy dialog zaznamu ID: volba tiskopisu skupiny ID_Skupina a tiskarny; OK posle
+    ''' tiskopis s ID jako dotazem do fronty tiskoveho serveru (Print). Vraci True, kdyz se tisk odeslal.
+    ''' </summary>
+    Public Function PrintDialogModal(ByVal ID_Skupina As Integer, ByVal ID As String, ByVal Titulek As String, ByVal Owner As Form, ByVal IDPartner As Integer) As Boolean
+        Using f As New Form With {.Text = Titulek, .Width = 420, .Height = 170, .StartPosition = FormStartPosition.CenterParent, .FormBorderStyle = FormBorderStyle.FixedDialog, .MinimizeBox = False, .MaximizeBox = False}
+            Dim cboDoc As New UltraComboEditor With {.Name = "cboTiskopis", .Dock = DockStyle.Top}
+            Dim cboPrinter As New UltraComboEditor With {.Name = "cboTiskarna", .Dock = DockStyle.Top}
+            Dim ok As New Button With {.Name = "btnTisk", .Text = Ixleza.Controls.TSaver.TranslateObject("Tisk"), .Dock = DockStyle.Bottom, .DialogResult = DialogResult.OK}
+            f.Controls.Add(cboPrinter)
+            f.Controls.Add(cboDoc)
+            f.Controls.Add(ok)
+            f.AcceptButton = ok
+            GetList_AvailableDocs(ID_Skupina, cboDoc, -1, False, True)
+            GetList_Printers(cboPrinter)
+            If f.ShowDialog(Owner) <> DialogResult.OK OrElse cboDoc.SelectedItem Is Nothing Then Return False
+            Return Print.Print(CInt(cboDoc.SelectedItem.DataValue), Titulek, ID, Printer:=CStr(cboPrinter.Value & ""))
+        End Using
+    End Function
+
 End Module
 End Namespace

@@ -1,9 +1,60 @@
 Namespace Setting
 ''' <summary>
 ''' Nastaveni skladu a produktu. Vlastnosti drzi Core.Shared.Setting.SettingForSkladProdukty (038);
-''' tato trida je dedi.
+''' tato trida je dedi a pridava typ umisteni a uroven pozic skladu a primarniho dodavatele.
 ''' </summary>
 Public Class SettingForSkladProdukty
     Inherits Core.[Shared].Setting.SettingForSkladProdukty
+
+    ''' <summary>Typ umisteni ve skladu; cisla 038 (_NA, Zakladni, Zjednodusene) zustavaji.</summary>
+    Public Shadows Enum TypyUmisteniVeSkladu
+        _NA = -1
+        NEDEFINOVANO = -1
+        Zakladni = 0
+        RozvrzeniUmisteni = 1
+        Zjednodusene = 2
+        SekceRadaRegal_Oddil_PolicePatro = 3
+        JmenoPozice = 4
+        Radky_Jednosloupcove = 5
+        positionsFromCustomCreation = 6
+    End Enum
+
+    ''' <summary>Pozice patri kartam (WHCard), nebo skupinam zbozi (WHGroup).</summary>
+    Public Enum WHLocationLevel
+        WHCard = 1
+        WHGroup = 2
+    End Enum
+
+    ''' <summary>Typ umisteni ve skladu IDSklad (radek 70000001, spolecny vsem skladum).</summary>
+    Public Shared Overloads ReadOnly Property TypUmisteniVeSkladu(ByVal IDSklad As Integer) As TypyUmisteniVeSkladu
+        Get
+            Return CType(CInt(Val(Value(70000001))), TypyUmisteniVeSkladu)
+        End Get
+    End Property
+
+    ''' <summary>Uroven pozic ve skladu IDSklad (radek 70000003: 2 = skupiny, jinak karty).</summary>
+    Public Shared ReadOnly Property LocationLevel(ByVal IDSklad As Integer) As WHLocationLevel
+        Get
+            Return If(Val(Value(70000003)) = WHLocationLevel.WHGroup, WHLocationLevel.WHGroup, WHLocationLevel.WHCard)
+        End Get
+    End Property
+
+    ''' <summary>Primarni dodavatel skladu (radek 70000004), -1 kdyz neni nastaven.</summary>
+    Public Shared ReadOnly Property IDDodavatelPrimarni As Integer
+        Get
+            Dim ID As Integer = CInt(Val(Value(70000004)))
+            Return If(ID > 0, ID, -1)
+        End Get
+    End Property
+
+    Private Shared Function Value(ByVal ID As Integer) As String
+        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@ID", ID)
+            Return Trim(Cmd.ExecuteScalar & "")
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -15,6 +15,20 @@ Public Class UI
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Jako TaskShow; AllowCancel prida tlacitko, ktere ulohu prerusi (TaskChange to vrati v Canceled).</summary>
+    Public Shared Sub TaskShow(ByVal Owner As Control, ByVal Caption As String, ByVal Text As String, ByVal Note As String, ByVal AllowCancel As Boolean)
+        TaskShow(Owner, Caption, Text, Note)
+        iTask.AllowCancel = AllowCancel
+    End Sub
+
+    ''' <summary>Zmeni texty okna ulohy; Canceled je True, kdyz uzivatel ulohu prerusil.</summary>
+    Public Shared Sub TaskChange(ByVal Caption As String, ByVal Text As String, ByVal Note As String, ByRef Canceled As Boolean)
+        If iTask Is Nothing OrElse iTask.IsDisposed Then Return
+        iTask.SetTexts(Caption, Text, Note)
+        Application.DoEvents()
+        Canceled = iTask.Canceled
+    End Sub
+
     Public Shared Sub TaskHide()
         If iTask IsNot Nothing AndAlso Not iTask.IsDisposed Then iTask.Close()
         iTask = Nothing
@@ -70,6 +84,21 @@ Public Class UI
         Inherits Form
         Protected ReadOnly LblText As New Label With {.Dock = DockStyle.Top, .Height = 40}
         Protected ReadOnly LblNote As New Label With {.Dock = DockStyle.Top, .Height = 40}
+        Private WithEvents BtnCancel As New Button With {.Dock = DockStyle.Bottom, .Text = "Storno", .Visible = False}
+        Public Property Canceled As Boolean
+
+        Public Property AllowCancel As Boolean
+            Get
+                Return BtnCancel.Visible
+            End Get
+            Set(ByVal value As Boolean)
+                BtnCancel.Visible = value
+            End Set
+        End Property
+
+        Private Sub BtnCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnCancel.Click
+            Canceled = True
+        End Sub
 
         Public Sub New()
             FormBorderStyle = FormBorderStyle.FixedToolWindow
@@ -78,6 +107,7 @@ Public Class UI
             Size = New Size(400, 140)
             Controls.Add(LblNote)
             Controls.Add(LblText)
+            Controls.Add(BtnCancel)
         End Sub
 
         Public Sub SetTexts(ByVal Caption As String, ByVal Text As String, ByVal Note As String)

@@ -24,5 +24,17 @@ Public Class Sklady
             Return S
         End Get
     End Property
+
+    ''' <summary>Hlavni sklad podskladu (jeho ID_Parent); hlavni sklad vrati sam sebe.</summary>
+    Public Shared Function IDHlavniSkladPodskladu(ByVal ID As Integer) As Integer
+        Dim cm As New SqlClient.SqlCommand("SELECT ID_Parent FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Dim Parent As Integer = CInt(Val(cm.ExecuteScalar & ""))
+            Return If(Parent > 0, Parent, ID)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -14,5 +14,53 @@ Public Class Vydejka
             Return iInterface
         End Get
     End Property
+    ''' <summary>Volby zalozeni vydejky.</summary>
+    Public Class CreateOptions
+        Public Property Poznamka As String = ""
+    End Class
+
+    ''' <summary>
+    ''' Zalozi vydejku odberateli IDOdberatel (prijemce IDPrijemce) ze skladu IDSklad; vraci jeji ID
+    ''' (-1 pri chybe).
+    ''' </summary>
+    Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDOdberatel As Integer, ByVal IDPrijemce As Integer, ByVal Druh As Enums.DruhVydeje,
+                                  ByVal IDSklad As Integer, ByVal Prevod As Boolean, ByVal IDObjednavka As Integer, ByVal Options As CreateOptions) As Integer
+        Return Prijemka.Zalozit(If(Prevod, Enums.DruhPohybu.PrevodZeSkladu, Enums.DruhPohybu.Vydej), Session, IDOdberatel, IDPrijemce, -1, Druh, IDSklad, IDObjednavka, Now)
+    End Function
+
+    ''' <summary>
+    ''' Prida na vydejku polozku produktu IDProdukt (karta IDSkladKarta); se Zpracovat ji vyda z
+    ''' karty (snizi stav). Vraci ID polozky (-1 pri nulovem mnozstvi nebo chybe).
+    ''' </summary>
+    Public Shared Function CreateItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDVydejka As Integer, ByVal IDProdukt As Integer, ByVal IDSkladKarta As Integer, ByVal IDMJ As Integer,
+                                      ByVal Mnozstvi As Double, ByVal Poznamka As String, ByVal CenaVydejni As Double, ByVal PC As Double, ByVal MOC As Double, ByVal IDMenaCeny As Integer,
+                                      ByVal SlevaProcenta As Double, ByVal BezDPH As Boolean, ByVal IDVyrobek As Integer, ByVal Zpracovat As Boolean, ByVal IDObjednavka As Integer,
+                                      ByVal IDPripad As Integer, ByVal IDObjednavkaPolozka As Integer, ByVal IDProdejce As Integer, ByVal IDParentItem As Integer, ByVal Negate As Boolean,
+                                      ByVal IDReklamace As Integer, ByVal IDOriginItem As Integer, ByVal IDVratka As Integer, ByVal IDVratkaPolozka As Integer, ByVal IDSklad As Integer, ByVal IDPozice As Integer) As Integer
+        Return Prijemka.ZapsatPolozku(IDVydejka, IDProdukt, IDSkladKarta, IDMJ, 0, Mnozstvi, Poznamka, CenaVydejni, Zpracovat)
+    End Function
+
+    ''' <summary>Interni vydejka (DOKLADY_Prijemky.Je_Interni = 1).</summary>
+    Public Shared Property InterniVydejka(ByVal IDVydejka As Integer) As Boolean
+        Get
+            Dim cm As New SqlCommand("SELECT isnull(Je_Interni,0) FROM DOKLADY_Prijemky WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", IDVydejka)
+                Return Val(cm.ExecuteScalar & "") = 1
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+        Set(ByVal value As Boolean)
+            Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET Je_Interni=@Je WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Je", If(value, 1, 0))
+                cm.Parameters.AddWithValue("@ID", IDVydejka)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
 End Class
 End Namespace

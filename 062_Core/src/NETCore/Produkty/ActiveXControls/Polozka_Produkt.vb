@@ -2,6 +2,8 @@ Namespace NETCore.Produkty.ActiveXControls
 ''' <summary>
 ''' Vyber skupiny zbozi (SKLAD_Produkty) podle kodu zbozi: po zadani kodu (Enter nebo opusteni
 ''' pole) najde skupinu a drzi jeji ID (IDSkupina, -1 = zadna); nastavene ID ukaze kod a znacku.
+''' S GetPodprodukt vybira podprodukt (radek SKLAD_Produkty, IDPodprodukt) a IDSkupina je jeho
+''' ID_Parent. Vyber uzivatelem hlasi ev_IDCahnge.
 ''' </summary>
 Public Class Polozka_Produkt
     Inherits System.Windows.Forms.UserControl
@@ -10,6 +12,9 @@ Public Class Polozka_Produkt
     Private ReadOnly lblPopis As New Label With {.AutoSize = False, .TextAlign = ContentAlignment.MiddleLeft}
     Private ReadOnly lblNazev As New Label With {.AutoSize = False, .TextAlign = ContentAlignment.MiddleLeft}
     Private iIDSkupina As Integer = -1
+    Private iIDPodprodukt As Integer = -1
+
+    Public Event ev_IDCahnge(ByVal NewID As Integer)
 
     Public Sub New()
         lblPopis.SetBounds(0, 2, 100, 18)
@@ -51,7 +56,28 @@ Public Class Polozka_Produkt
     Public Property GetPodprodukt As Boolean
     Public Property HledatProdukty As Boolean
     Public Property IDDodavatel As Integer = -1
-    Public Property IDPodprodukt As Integer = -1
+    Public Property IDPodprodukt As Integer
+        Get
+            Return iIDPodprodukt
+        End Get
+        Set(ByVal value As Integer)
+            iIDPodprodukt = If(value > 0, value, -1)
+            If Not GetPodprodukt Then Exit Property
+            If iIDPodprodukt = -1 Then IDSkupina = -1 : Exit Property
+            Dim cm As New SqlCommand("SELECT Kod_Zbozi, TecDoc_BrandName, ID_Parent FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", iIDPodprodukt)
+                Using rd As SqlDataReader = cm.ExecuteReader
+                    If rd.Read Then
+                        iIDSkupina = If(Val(rd("ID_Parent") & "") > 0, CInt(rd("ID_Parent")), -1)
+                        txt_KodZbozi.Text = Trim(rd("Kod_Zbozi") & "") : lblNazev.Text = Trim(rd("TecDoc_BrandName") & "")
+                    End If
+                End Using
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
     Public Property IDSklad As Integer = -1
     Public Property ViewAddButton As Boolean = True
     Public Property ViewClearButton As Boolean = True
@@ -68,15 +94,18 @@ Public Class Polozka_Produkt
 
     Private Sub Najit()
         Dim Kod As String = Trim(txt_KodZbozi.Text)
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod ORDER BY ID", Database.Connection)
+        ' S GetPodprodukt se hleda produkt skupiny (radek s ID_Parent) podle jeho kodu nebo kodu skupiny.
+        Dim cm As New SqlCommand(If(GetPodprodukt, "SELECT TOP 1 P.ID FROM SKLAD_Produkty P LEFT JOIN SKLAD_Produkty S ON S.ID=P.ID_Parent WHERE P.ID_Parent>0 AND (P.Kod_Zbozi=@Kod OR S.Kod_Zbozi=@Kod) ORDER BY P.ID", "SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod ORDER BY ID"), Database.Connection)
         Try
             cm.Parameters.AddWithValue("@Kod", Kod)
             Dim o As Object = cm.ExecuteScalar
-            IDSkupina = If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
-            If iIDSkupina = -1 Then txt_KodZbozi.Text = Kod
+            Dim ID As Integer = If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+            If GetPodprodukt Then IDPodprodukt = ID Else IDSkupina = ID
+            If ID = -1 Then txt_KodZbozi.Text = Kod
         Finally
             Database.Close(cm)
         End Try
+        RaiseEvent ev_IDCahnge(If(GetPodprodukt, iIDPodprodukt, iIDSkupina))
     End Sub
 
     Private Sub txt_KodZbozi_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt_KodZbozi.KeyDown

@@ -14,5 +14,28 @@ Public Class Skupina
             Return iInterface
         End Get
     End Property
+
+    ''' <summary>
+    ''' Karty produktu skupiny IDSkupina ve skladu IDSklad s jejich stavem (MJ_FIFO), serazene podle ID
+    ''' karty; s JenSkladem jen karty se stavem nad nulou.
+    ''' </summary>
+    Public Shared Function PrehledKaret(ByVal IDSkupina As Integer, ByVal IDSklad As Integer, ByVal JenSkladem As Boolean) As SortedList(Of Integer, Double)
+        Dim Karty As New SortedList(Of Integer, Double)
+        Dim cm As New SqlCommand("SELECT SKLAD_Karty.ID, isnull(SKLAD_Karty.MJ_FIFO,0) as MJ FROM SKLAD_Karty JOIN SKLAD_Produkty ON SKLAD_Produkty.ID=SKLAD_Karty.ID_Produkt " &
+                                 "WHERE SKLAD_Produkty.ID_Parent=@Skupina AND SKLAD_Karty.ID_Sklad=@Sklad AND (@Jen=0 OR isnull(SKLAD_Karty.MJ_FIFO,0) > 0)", Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
+            cm.Parameters.AddWithValue("@Sklad", IDSklad)
+            cm.Parameters.AddWithValue("@Jen", If(JenSkladem, 1, 0))
+            rd = cm.ExecuteReader
+            While rd.Read
+                Karty(CInt(rd("ID"))) = CDbl(rd("MJ"))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Return Karty
+    End Function
 End Class
 End Namespace

@@ -1,0 +1,21 @@
+Namespace NETCore.Produkty.Enums
+''' <summary>
+''' Uroven skladove struktury, na kterou plati sleva nebo rabat (ID_Skupina_Typ).
+''' </summary>
+Public Enum UrovenSkladu
+    Vse = -1
+    Zadna = 0
+    Skupina = 1
+    Podskupina = 2
+    Sortiment = 3
+    Produkt = 4
+    ' Jmena urovni, jak je pise cast Partneri (046).
+    Skupina1 = 1
+    Skupina2 = 2
+    Skupina3 = 3
+    ''' <summary>Samostatne pravidlo mimo strukturu skladu.</summary>
+    Oddelena = 5
+    ''' <summary>Bez urovne (inventura bez omezeni na skupinu).</summary>
+    NEDEFINOVANO = 0
+End Enum
+End Namespace

@@ -1,0 +1,17 @@
+Namespace NETCore.Warehouse.Enums
+''' <summary>
+''' Druh vydeje (DOKLADY_Prijemky.ID_DruhVydeje), jak ho cisluje Core.Shared.NETCore.Sklad.Enums.DruhVydeje (038).
+''' </summary>
+Public Enum DruhVydeje
+    BeznyVydej = 1
+    VydejDoVyroby = 2
+    LikvidaceZasob = 3
+    OstatniVydej = 99
+    Dobropis = 101
+    Reklamace = 102
+    InventureniZapis = 201
+    Rezie = 202
+    InterniPrevod = 203
+    Rezervace = 204
+End Enum
+End Namespace

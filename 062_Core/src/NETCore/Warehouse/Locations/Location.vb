@@ -1,0 +1,50 @@
+Namespace NETCore.Warehouse.Locations
+''' <summary>
+''' Skladove pozice (SKLAD_CIS_Pozice): nazev pozice slozeny z jejich casti (sektor, patro, ulice,
+''' rada, regal, police, oddil, police oddilu) a pozice skupin ve skladu.
+''' </summary>
+Public Class Location
+
+    ''' <summary>Pozice se zbozim (WithStock, OnStock, Positions), prazdne (WithoutStock, EmptyPosition, Empty), nebo smazane.</summary>
+    Public Enum OnStockTypes
+        WithStock = 1
+        OnStock = 1
+        Positions = 1
+        WithoutStock = 2
+        EmptyPosition = 2
+        Empty = 2
+        DeletedPosition = 3
+    End Enum
+
+    ''' <summary>Vyraz nazvu pozice nad tabulkou s aliasem Poz: neprazdne casti oddelene pomlckou.</summary>
+    Private Const NazevPozice As String = "isnull(Poz.Sektor,'') + CASE WHEN isnull(Poz.Patro,'')='' THEN '' ELSE '-' + Poz.Patro END + CASE WHEN isnull(Poz.Ulice,'')='' THEN '' ELSE '-' + Poz.Ulice END + CASE WHEN isnull(Poz.Rada,'')='' THEN '' ELSE '-' + Poz.Rada END + CASE WHEN isnull(Poz.Regal,'')='' THEN '' ELSE '-' + Poz.Regal END + CASE WHEN isnull(Poz.Police,'')='' THEN '' ELSE '-' + Poz.Police END + CASE WHEN isnull(Poz.Oddil,'')='' THEN '' ELSE '-' + Poz.Oddil END + CASE WHEN isnull(Poz.OddilPolice,'')='' THEN '' ELSE '-' + Poz.OddilPolice END"
+
+    ''' <summary>Dotaz s ID a nazvem (Position) kazde pozice, pro pripojeni jako poddotaz.</summary>
+    Public Shared ReadOnly Property TablePositionsWithPattern As String
+        Get
+            Return "SELECT Poz.ID, " & NazevPozice & " as Position FROM SKLAD_CIS_Pozice Poz"
+        End Get
+    End Property
+
+    ''' <summary>Nazev pozice s danym ID ("" kdyz neni).</summary>
+    Public Shared Function GetPoziceNazev(ByVal ID As Integer) As String
+        Dim cm As New SqlCommand("SELECT Position FROM (" & TablePositionsWithPattern & ") P WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return Trim(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Poddotaz vracejici v jednom radku (carkami) nazvy dynamickych pozic skupiny ze sloupce
+    ''' ColumnSkupina ve skladu IDSklad: se zbozim (Qty &gt; 0), prazdnych, nebo smazanych.
+    ''' </summary>
+    Public Shared Function DynamicPositionsWithPatternInOneLine(ByVal Typ As OnStockTypes, ByVal ColumnSkupina As String, ByVal IDSklad As Integer) As String
+        Return "(SELECT string_agg(" & NazevPozice & ", ',') FROM SKLAD_Karty_Umisteni_Dynamicke Dyn LEFT JOIN SKLAD_CIS_Pozice Poz ON Poz.ID=Dyn.ID_Pozice " &
+               "WHERE Dyn.ID_Sklad=" & CInt(IDSklad) & " AND Dyn.ID_Skupina=" & ColumnSkupina & " AND " &
+               If(Typ = OnStockTypes.DeletedPosition, "isnull(Dyn.IsDeleted,0)=1", "isnull(Dyn.IsDeleted,0)<>1 AND " & If(Typ = OnStockTypes.WithStock, "isnull(Dyn.Qty,0) > 0", "isnull(Dyn.Qty,0) <= 0")) & ")"
+    End Function
+End Class
+End Namespace

@@ -1,0 +1,83 @@
+Namespace NETCore.Warehouse.SkladoveKarty
+''' <summary>
+''' Skladove karty (SKLAD_Karty): Core.Shared.NETCore.Sklad.SkladoveKarty.Karta (038), zustatek
+''' karty a jeji skladova cena; drzi rozhrani karet, ktere pri startu preda MapClasses (SetNew).
+''' </summary>
+Public Class Karta
+    Inherits Core.[Shared].NETCore.Sklad.SkladoveKarty.Karta
+
+    Private Shared iInterface As IxlezaInterface_Karty = Nothing
+
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Karty)
+        iInterface = Value
+    End Sub
+
+    Public Shared ReadOnly Property GetNew As IxlezaInterface_Karty
+        Get
+            Return iInterface
+        End Get
+    End Property
+
+    ''' <summary>Zustatek karty v merne jednotce.</summary>
+    Public Structure Zustatek
+        Public MJSkladem As Double
+        ''' <summary>K dispozici (skladem, zde bez rezervaci).</summary>
+        Public MJDispozice As Double
+    End Structure
+
+    ''' <summary>Zustatek karty (MJ_FIFO); neexistujici karta ma 0.</summary>
+    Public Shared ReadOnly Property MJZustatek(ByVal ID As Integer) As Zustatek
+        Get
+            Dim Skladem As Double = Database.cSysnum(Hodnota("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", ID) & "")
+            Return New Zustatek With {.MJSkladem = Skladem, .MJDispozice = Skladem}
+        End Get
+    End Property
+
+    ''' <summary>Skladova cena za MJ (FIFO_Cena); neexistujici karta ma 0.</summary>
+    Public Shared ReadOnly Property Cena_Skladova(ByVal ID As Integer) As Double
+        Get
+            Return Database.cSysnum(Hodnota("SELECT FIFO_Cena FROM SKLAD_Karty WHERE ID=@ID", ID) & "")
+        End Get
+    End Property
+
+    ''' <summary>Produkt karty (SKLAD_Karty.ID_Produkt); neexistujici karta ma -1.</summary>
+    Public Shared ReadOnly Property IDProdukt(ByVal ID As Integer) As Integer
+        Get
+            Dim v As Integer = CInt(Val(Hodnota("SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@ID", ID) & ""))
+            Return If(v > 0, v, -1)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Vyber skladove pozice skladu IDSklad v seznamu (SKLAD_CIS_Pozice); vraci ID vybrane pozice,
+    ''' -1 = nevybrano.
+    ''' </summary>
+    Public Shared Function GetPositionList(ByVal MultiSelect As Boolean, ByVal IDSklad As Integer) As Integer
+        Dim Seznam As New DataTable
+        Using ad As New SqlDataAdapter("SELECT Pozice.ID, Pozice.Position as Pozice FROM (" & Locations.Location.TablePositionsWithPattern & ") Pozice LEFT JOIN SKLAD_CIS_Pozice ON SKLAD_CIS_Pozice.ID=Pozice.ID WHERE isnull(SKLAD_CIS_Pozice.ID_Sklad,@IDSklad)=@IDSklad ORDER BY Pozice.Position", Database.Connection)
+            ad.SelectCommand.Parameters.AddWithValue("@IDSklad", IDSklad)
+            ad.Fill(Seznam)
+            Database.Close(ad.SelectCommand)
+        End Using
+        Using f As New Form With {.Text = Ixleza.Controls.TSaver.TranslateObject("Skladové pozice"), .Width = 320, .Height = 400, .StartPosition = FormStartPosition.CenterParent}
+            Dim lst As New ListBox With {.Name = "lstPozice", .Dock = DockStyle.Fill, .DataSource = Seznam, .DisplayMember = "Pozice", .ValueMember = "ID"}
+            Dim ok As New Button With {.Name = "btnOK", .Text = "OK", .Dock = DockStyle.Bottom, .DialogResult = DialogResult.OK}
+            f.Controls.Add(lst)
+            f.Controls.Add(ok)
+            f.AcceptButton = ok
+            If f.ShowDialog() <> DialogResult.OK OrElse lst.SelectedValue Is Nothing Then Return -1
+            Return CInt(lst.SelectedValue)
+        End Using
+    End Function
+
+    Private Shared Function Hodnota(ByVal SQL As String, ByVal ID As Integer) As Object
+        Dim cm As New SqlClient.SqlCommand(SQL, Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+End Class
+End Namespace

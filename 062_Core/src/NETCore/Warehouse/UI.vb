@@ -1,0 +1,81 @@
+Namespace NETCore.Warehouse
+''' <summary>
+''' Seznamy skladu (PROVOZOVNY_CIS_Sklady) a druhu prijmu a vydeje (DOKLADY_CIS_Druh_Prijmu,
+''' DOKLADY_CIS_Druh_Vydeje) pro formulare.
+''' </summary>
+Public Class UI
+
+    ''' <summary>Volby seznamu skladu: vybrany sklad a omezeni na stredisko (-1 vsechna).</summary>
+    Public Class WarehouseListOptions
+        Public Property SelectID As Integer = -1
+        Public Property IDStredisko As Integer = -1
+    End Class
+
+    ''' <summary>
+    ''' Naplni seznam nearchivovanymi sklady ("cislo - nazev"), s IDStredisko jen sklady strediska,
+    ''' a vybere SelectID (jinak prvni).
+    ''' </summary>
+    Public Shared Sub SeznamSkladu(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, Optional ByVal Options As WarehouseListOptions = Nothing)
+        If Options Is Nothing Then Options = New WarehouseListOptions
+        Dim cm As New SqlCommand("SELECT ID, isnull(Number,'') + ' - ' + isnull(Name,'') as Nazev FROM PROVOZOVNY_CIS_Sklady WHERE isnull(Archivace,0)=0 AND (@Stredisko<1 OR ID_Stredisko=@Stredisko) ORDER BY Number, ID", Database.Connection)
+        Dim Polozky As New List(Of KeyValuePair(Of Integer, String))
+        Try
+            cm.Parameters.AddWithValue("@Stredisko", Options.IDStredisko)
+            Using rd As SqlDataReader = cm.ExecuteReader
+                While rd.Read
+                    Polozky.Add(New KeyValuePair(Of Integer, String)(CInt(rd("ID")), Trim(rd("Nazev") & "")))
+                End While
+            End Using
+        Finally
+            Database.Close(cm)
+        End Try
+        Ciselniky.UI.FillCombo(Cbo, Polozky, Options.SelectID)
+    End Sub
+
+    ''' <summary>Naplni seznam druhy vydeje a vybere Selected.</summary>
+    Public Shared Sub FillListOfDruhVydeje(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer, ByVal AddEmpty As Boolean)
+        Ciselniky.UI.FillTable("DOKLADY_CIS_Druh_Vydeje", Cbo, Selected, AddEmpty)
+    End Sub
+
+    ''' <summary>Naplni seznam druhy prijmu a vybere Selected.</summary>
+    Public Shared Sub FillListOfDruhPrijmu(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer, ByVal AddEmpty As Boolean)
+        Ciselniky.UI.FillTable("DOKLADY_CIS_Druh_Prijmu", Cbo, Selected, AddEmpty)
+    End Sub
+
+    ''' <summary>Druh pohybu skladoveho dokladu (DOKLADY_Prijemky.ID_Typ): prijem, vydej nebo prevod.</summary>
+    Public Shared Function StcokDocumentType(ByVal ID As Integer) As Enums.DruhPohybu
+        Dim cm As New SqlCommand("SELECT ID_Typ FROM DOKLADY_Prijemky WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return CType(CInt(Val(cm.ExecuteScalar & "")), Enums.DruhPohybu)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Porovnatelny klic pozice: osm casti pozice (sektor, patro, ulice, rada, regal, police,
+    ''' oddil, police oddilu), kazda zleva doplnena nulami na 6 znaku (delsi jen poslednich 6).
+    ''' Bez pozice (ID &lt; 1) da prazdny retezec.
+    ''' </summary>
+    Public Shared Function ComparableDynamicPosition(ByVal IDPozice As Integer) As String
+        If IDPozice < 1 Then Return ""
+        Dim cm As New SqlCommand("SELECT Sektor, Patro, Ulice, Rada, Regal, Police, Oddil, OddilPolice FROM SKLAD_CIS_Pozice WHERE ID=@ID", Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            cm.Parameters.AddWithValue("@ID", IDPozice)
+            rd = cm.ExecuteReader
+            If Not rd.Read Then Return ""
+            Dim Klic As String = ""
+            For i As Integer = 0 To 7
+                Dim Cast As String = "000000" & rd(i) & ""
+                Klic &= Cast.Substring(Cast.Length - 6)
+            Next
+            Return Klic
+        Finally
+            Database.Close(rd, cm)
+        End Try
+    End Function
+
+End Class
+End Namespace
