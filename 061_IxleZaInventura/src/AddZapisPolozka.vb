@@ -11,14 +11,14 @@ Public Class AddZapisPolozka
     Private iIDPozice As Integer = -1
     Private AddNewMode As Boolean = False
 
-    Friend WithEvents Polozka_Produkt1 As New Core.NETCore.Produkty.ActiveXControls.Polozka_Produkt With {.GetPodprodukt = True, .ProductLabel = "Produkt", .Dock = DockStyle.Top}
-    Friend WithEvents Nm_mnozstvi_Zapis As New TextBox With {.Dock = DockStyle.Top}
-    Friend nm_Mnozstvi As New NumericUpDown With {.Dock = DockStyle.Top, .DecimalPlaces = 2, .Minimum = -999999999, .Maximum = 999999999, .ReadOnly = True}
-    Friend txtSkladovaCena As New TextBox With {.Dock = DockStyle.Top}
-    Friend TxtPoznamka As New TextBox With {.Dock = DockStyle.Top}
-    Friend WithEvents BtnOK As New Button With {.Text = "OK", .Dock = DockStyle.Right}
-    Friend WithEvents BtnOKRetry As New Button With {.Text = "OK a další", .Dock = DockStyle.Right}
-    Friend WithEvents BtnStorno As New Button With {.Text = "Storno", .Dock = DockStyle.Right}
+    Friend WithEvents Polozka_Produkt1 As New Core.NETCore.Produkty.ActiveXControls.Polozka_Produkt With {.Name = "Polozka_Produkt1", .GetPodprodukt = True, .ProductLabel = "Produkt", .Dock = DockStyle.Top}
+    Friend WithEvents Nm_mnozstvi_Zapis As New TextBox With {.Name = "Nm_mnozstvi_Zapis", .Dock = DockStyle.Top}
+    Friend nm_Mnozstvi As New NumericUpDown With {.Name = "nm_Mnozstvi", .Dock = DockStyle.Top, .DecimalPlaces = 2, .Minimum = -999999999, .Maximum = 999999999, .ReadOnly = True}
+    Friend txtSkladovaCena As New TextBox With {.Name = "txtSkladovaCena", .Dock = DockStyle.Top}
+    Friend TxtPoznamka As New TextBox With {.Name = "TxtPoznamka", .Dock = DockStyle.Top}
+    Friend WithEvents BtnOK As New Button With {.Name = "BtnOK", .Text = "OK", .Dock = DockStyle.Right}
+    Friend WithEvents BtnOKRetry As New Button With {.Name = "BtnOKRetry", .Text = "OK a další", .Dock = DockStyle.Right}
+    Friend WithEvents BtnStorno As New Button With {.Name = "BtnStorno", .Text = "Storno", .Dock = DockStyle.Right}
 
     Public Sub New(ByVal ID As Integer, ByVal IDInventura As Integer, ByVal IDPozice As Integer, ByVal AddNewMode As Boolean)
         Me.Text = "Zápis položky inventury"

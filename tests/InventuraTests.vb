@@ -1,0 +1,177 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+Imports IxleZa.Inventura
+
+''' <summary>
+''' Menu key INVENTURA (FrmList_Inventury) through 061's own screens on the SQL Server stand-in:
+''' a new inventory of a warehouse with a product in stock, a counted entry, the differences and
+''' the inventory closed by posting them as a stock issue.
+''' </summary>
+<Collection("Start")>
+Public Class InventuraTests
+    Implements IDisposable
+
+    Private Const Kod As String = "INVT-1"
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+    Private ReadOnly IDDodavatel, IDSkupina, IDProdukt, IDKarta As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        ' As MapClasses does.
+        Core.NETCore.InventuraSkladu.Inventura.SetNew(PCLInventura.GetNew)
+        ' Stock entered: 10 pieces at 25 of a supplier's product in the warehouse.
+        IDDodavatel = CInt(Value("INSERT INTO SYSTEM_KONTAKTY (NazevFirmy, JeDodavatel_Zkratka) VALUES (N'Inventura dodavatel', N'INV') SELECT SCOPE_IDENTITY()"))
+        IDSkupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'" & Kod & "') SELECT SCOPE_IDENTITY()"))
+        IDProdukt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, ID_Dodavatel) VALUES (2, @ID, N'" & Kod & "-D', " & IDDodavatel & ") SELECT SCOPE_IDENTITY()", IDSkupina))
+        IDKarta = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, 10, 25) SELECT SCOPE_IDENTITY()", IDProdukt))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each F In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf F Is IxleZa.Inventura.Inventura OrElse TypeOf F Is FrmList_Inventury Then F.Dispose()
+        Next
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID", IDKarta)
+        Value("DELETE FROM DOKLADY_Prijemky WHERE ID IN (SELECT ID_Prijemka FROM INVENTURA_PrijemVydej WHERE ID_Inventura IN (SELECT ID FROM INVENTURA WHERE ID_Sklad=1))")
+        For Each T In {"INVENTURA_PrijemVydej", "INVENTURA_Sklad", "INVENTURA_SkladAC", "INVENTURA_Zapis", "INVENTURA_MP"}
+            Value("DELETE FROM " & T & " WHERE ID_Inventura IN (SELECT ID FROM INVENTURA WHERE ID_Sklad=1 OR ID_Sklad IS NULL)")
+        Next
+        Value("DELETE FROM INVENTURA WHERE ID_Sklad=1 OR ID_Sklad IS NULL")
+        Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", IDKarta)
+        Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID OR ID_Parent=@ID", IDSkupina)
+        Value("DELETE FROM SYSTEM_KONTAKTY WHERE ID=@ID", IDDodavatel)
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
+    End Sub
+
+#Region "Helpers"
+    ''' <summary>Opens the list as MainForm's RunModuleInternal does for INVENTURA.</summary>
+    Private Shared Function Open() As FrmList_Inventury
+        If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(28) Then Return Nothing
+        Dim F As New FrmList_Inventury
+        F.Show()
+        Nacteno(F)
+        Return F
+    End Function
+
+    ''' <summary>Waits until the list's asynchronous load has ended (the caption is enabled again).</summary>
+    Private Shared Sub Nacteno(F As Form)
+        Dim Caption = Find(Of Control)(F, "IxlezaCaption1")
+        Dim Konec = Now.AddSeconds(20)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop Until (Caption.Enabled AndAlso Find(Of UltraGrid)(F, "Grd").DataSource IsNot Nothing) OrElse Now > Konec
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks the tool Key of the toolbar of Owner (a list or a tab of the inventory).</summary>
+    Private Shared Sub Tool(Owner As Control, Key As String)
+        Dim Nastroje = CType(Owner.GetType().GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Owner), Ixleza.Controls.IToolbar)
+        Dim Caption = Nastroje.Tools(Key).SharedProps.Caption
+        Descendants(Owner).OfType(Of ToolStrip).SelectMany(Function(s) All(s.Items)).First(Function(i) i.Text = Caption).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
+    Private Shared Function All(Items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return Items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, All(CType(i, ToolStripDropDownItem).DropDownItems), {})))
+    End Function
+
+    ''' <summary>Runs Action and acts on each modal window it shows, in turn, with the next of Steps.</summary>
+    Private Shared Sub Dialogs(Action As Action, ParamArray Steps() As Action(Of Form))
+        Dim Done As New List(Of Form)
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Done.Count >= Steps.Length Then Return
+                                      Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not Done.Contains(x))
+                                      If Dlg Is Nothing Then Return
+                                      Done.Add(Dlg)
+                                      Dim S = Steps(Done.Count - 1)
+                                      Dlg.BeginInvoke(New MethodInvoker(Sub() S(Dlg)))
+                                  End Sub
+            Tick.Start()
+            Action()
+            Application.DoEvents()
+            Tick.Stop()
+        End Using
+    End Sub
+
+    Private Shared Function Answer(Result As DialogResult) As Action(Of Form)
+        Return Sub(Dlg) Dlg.DialogResult = Result
+    End Function
+
+    Private Shared Function Click(Name As String) As Action(Of Form)
+        Return Sub(Dlg) Klik(Find(Of Control)(Dlg, Name))
+    End Function
+
+    ''' <summary>Clicks a button, or a control that acts as one (NButton), as the mouse does.</summary>
+    Private Shared Sub Klik(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Types the product's code (Enter finds it) and the counted quantity, then OK.</summary>
+    Private Shared Function Zapis(KodProduktu As String, Mnozstvi As String) As Action(Of Form)
+        Return Sub(Dlg)
+                   Dim Txt = Find(Of Core.NETCore.Produkty.ActiveXControls.Polozka_Produkt)(Dlg, "Polozka_Produkt1").txt_KodZbozi
+                   Txt.Text = KodProduktu
+                   GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Txt, {New KeyEventArgs(Keys.Enter)})
+                   Find(Of TextBox)(Dlg, "Nm_mnozstvi_Zapis").Text = Mnozstvi
+                   Find(Of Button)(Dlg, "BtnOK").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Types the user's password into the confirmation and presses OK.</summary>
+    Private Shared Function Heslo(Text As String) As Action(Of Form)
+        Return Sub(Dlg)
+                   Dlg.Controls.OfType(Of TextBox).First().Text = Text
+                   Dlg.Controls.OfType(Of Button).First(Function(b) b.DialogResult = DialogResult.OK).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Makes a new inventory through the list's Add tool and its proposal dialog; returns the inventory's window.</summary>
+    Private Shared Function Nova(F As FrmList_Inventury, Krok As Action(Of Form)) As IxleZa.Inventura.Inventura
+        Dialogs(Sub() Tool(Find(Of Synaptic_Inventury)(F, "Synaptic_Inventury1"), "Add"), Krok)
+        Return Application.OpenForms.OfType(Of IxleZa.Inventura.Inventura).LastOrDefault()
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub INVENTURA_CountedShortageIsShownAndPostedWhenClosing()
+        Using F = Open()
+            Dim Inv = Nova(F, Click("btnAccept"))
+            Assert.NotNull(Inv)
+            Dim ID = CInt(Value("SELECT max(ID) FROM INVENTURA"))
+            ' The book stock was taken from the card.
+            Assert.Equal(10.0, CDbl(Value("SELECT sum(Mnozstvi) FROM INVENTURA_Sklad WHERE ID_Inventura=@ID", ID)))
+
+            ' 7 counted.
+            Dim Zapisy = Find(Of Synaptic_Inventura_Zapis)(Inv, "Synaptic_Inventura_Zapis1")
+            Dialogs(Sub() Tool(Zapisy, "Nový"), Zapis(Kod & "-D", "3+4"))
+            Assert.Equal(7.0, CDbl(Value("SELECT Mnozstvi FROM INVENTURA_Zapis WHERE ID_Inventura=@ID", ID)))
+
+            ' The differences: 3 missing, worth 75.
+            Dim Rozdily = Find(Of Synaptic_Inventura_Rozdily)(Inv, "Synaptic_Inventura_Rozdily1")
+            Tool(Rozdily, "Aktualizovat")
+            Dim Radek = Find(Of UltraGrid)(Rozdily, "Grd").Rows.Cast(Of UltraGridRow).Single()
+            Assert.Equal(-3.0, CDbl(Radek.Cells("Rozdil").Value))
+            Assert.Equal(-75.0, CDbl(Radek.Cells("RozdilCena").Value))
+
+            ' Closing: the differences loaded and posted after the password.
+            Dim Zapis_ = Find(Of Synaptic_Inventura_PrijemVydej)(Inv, "Synaptic_Inventura_PrijemVydej1")
+            Klik(Find(Of Control)(Zapis_, "btnNacteni"))
+            Dialogs(Sub() Klik(Find(Of Control)(Zapis_, "btnZapis")), Answer(DialogResult.Yes), Heslo("admin"))
+
+            Assert.Equal(1, CInt(Value("SELECT Uzavreno FROM INVENTURA WHERE ID=@ID", ID)))
+            Assert.Equal(7.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", IDKarta)))
+            Assert.Equal(2, CInt(Value("SELECT P.ID_Typ FROM DOKLADY_Prijemky P JOIN INVENTURA_PrijemVydej V ON V.ID_Prijemka=P.ID WHERE V.ID_Inventura=@ID", ID)))
+            Assert.Equal(1, CInt(Value("SELECT ID_Stav FROM INVENTURA_MP WHERE ID_Inventura=@ID", ID)))
+        End Using
+    End Sub
+End Class
