@@ -83,15 +83,21 @@ Public Class InventuraTests
         Return Items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, All(CType(i, ToolStripDropDownItem).DropDownItems), {})))
     End Function
 
-    ''' <summary>Runs Action and acts on each modal window it shows, in turn, with the next of Steps.</summary>
-    Private Shared Sub Dialogs(Action As Action, ParamArray Steps() As Action(Of Form))
+    ''' <summary>
+    ''' Runs Action and acts on each modal window it shows, in turn, with the next of Steps; returns
+    ''' the texts of the windows acted on (a message box keeps its text in a field of its own).
+    ''' </summary>
+    Private Shared Function Dialogs(Action As Action, ParamArray Steps() As Action(Of Form)) As List(Of String)
         Dim Done As New List(Of Form)
+        Dim Texts As New List(Of String)
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
                                       If Done.Count >= Steps.Length Then Return
                                       Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not Done.Contains(x))
                                       If Dlg Is Nothing Then Return
                                       Done.Add(Dlg)
+                                      Dim Fields = Dlg.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String))
+                                      Texts.Add(Dlg.Text & " " & String.Join(" ", Fields.Select(Function(x) CStr(x.GetValue(Dlg)))))
                                       Dim S = Steps(Done.Count - 1)
                                       Dlg.BeginInvoke(New MethodInvoker(Sub() S(Dlg)))
                                   End Sub
@@ -100,7 +106,8 @@ Public Class InventuraTests
             Application.DoEvents()
             Tick.Stop()
         End Using
-    End Sub
+        Return Texts
+    End Function
 
     Private Shared Function Answer(Result As DialogResult) As Action(Of Form)
         Return Sub(Dlg) Dlg.DialogResult = Result
@@ -172,6 +179,79 @@ Public Class InventuraTests
             Assert.Equal(7.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", IDKarta)))
             Assert.Equal(2, CInt(Value("SELECT P.ID_Typ FROM DOKLADY_Prijemky P JOIN INVENTURA_PrijemVydej V ON V.ID_Prijemka=P.ID WHERE V.ID_Inventura=@ID", ID)))
             Assert.Equal(1, CInt(Value("SELECT ID_Stav FROM INVENTURA_MP WHERE ID_Inventura=@ID", ID)))
+        End Using
+    End Sub
+    ''' <summary>A new inventory with Mnozstvi counted of the product; returns its window and its ID.</summary>
+    Private Function Sectena(F As FrmList_Inventury, Mnozstvi As String, ByRef ID As Integer) As IxleZa.Inventura.Inventura
+        Dim Inv = Nova(F, Click("btnAccept"))
+        ID = CInt(Value("SELECT max(ID) FROM INVENTURA"))
+        Dialogs(Sub() Tool(Find(Of Synaptic_Inventura_Zapis)(Inv, "Synaptic_Inventura_Zapis1"), "Nový"), Zapis(Kod & "-D", Mnozstvi))
+        Return Inv
+    End Function
+
+    <Fact>
+    Public Sub INVENTURA_CancelledProposalLeavesNoInventory()
+        Using F = Open()
+            Dim Pocet = CInt(Value("SELECT count(*) FROM INVENTURA"))
+            Dim Okna = Application.OpenForms.OfType(Of IxleZa.Inventura.Inventura).Count()
+            Assert.Single(Dialogs(Sub() Tool(Find(Of Synaptic_Inventury)(F, "Synaptic_Inventury1"), "Add"), Answer(DialogResult.Cancel)))
+            ' The number drawn for the proposal is given back: no row, no window.
+            Assert.Equal(Pocet, CInt(Value("SELECT count(*) FROM INVENTURA")))
+            Assert.Equal(Okna, Application.OpenForms.OfType(Of IxleZa.Inventura.Inventura).Count())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub INVENTURA_SurplusIsReceivedAndTheClosedInventoryTakesNoEntries()
+        Using F = Open()
+            Dim ID As Integer
+            Dim Inv = Sectena(F, "12", ID)
+            Dim Zpracovani = Find(Of Synaptic_Inventura_PrijemVydej)(Inv, "Synaptic_Inventura_PrijemVydej1")
+            Klik(Find(Of Control)(Zpracovani, "btnNacteni"))
+            Dialogs(Sub() Klik(Find(Of Control)(Zpracovani, "btnZapis")), Answer(DialogResult.Yes), Heslo("admin"))
+            ' 2 more than on the books: a receipt of 2 at the card's price.
+            Assert.Equal(12.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", IDKarta)))
+            Assert.Equal(1, CInt(Value("SELECT P.ID_Typ FROM DOKLADY_Prijemky P JOIN INVENTURA_PrijemVydej V ON V.ID_Prijemka=P.ID WHERE V.ID_Inventura=@ID", ID)))
+            Assert.Equal(50.0, CDbl(Value("SELECT Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID", IDKarta)))
+            ' Closed: a new entry is refused with a message.
+            Assert.Contains("Inventura je uzavřena", Dialogs(Sub() Tool(Find(Of Synaptic_Inventura_Zapis)(Inv, "Synaptic_Inventura_Zapis1"), "Nový"), Answer(DialogResult.OK)).Single())
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM INVENTURA_Zapis WHERE ID_Inventura=@ID", ID)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub INVENTURA_ShortageAboveTheStockIsPostedOnlyByASupervisor()
+        Using F = Open()
+            Dim ID As Integer
+            Dim Inv = Sectena(F, "7", ID)
+            ' Meanwhile 9 of the 10 were sold: 3 missing, only 1 left to issue.
+            Value("UPDATE SKLAD_Karty SET MJ_FIFO=1 WHERE ID=@ID", IDKarta)
+            Dim Zpracovani = Find(Of Synaptic_Inventura_PrijemVydej)(Inv, "Synaptic_Inventura_PrijemVydej1")
+            Klik(Find(Of Control)(Zpracovani, "btnNacteni"))
+            Assert.Equal("Nedostatečné množství", Find(Of UltraGrid)(Zpracovani, "grdRozdily").Rows(0).Cells("MoznostZpracovani").Value)
+            Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", False, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+            Dim Okna = Dialogs(Sub() Klik(Find(Of Control)(Zpracovani, "btnZapis")), Answer(DialogResult.Yes), Answer(DialogResult.OK))
+            Assert.Contains("SUPERVISOR", Okna(1))
+            Assert.NotEqual(1, CInt(Value("SELECT isnull(Uzavreno,0) FROM INVENTURA WHERE ID=@ID", ID)))
+            Assert.Equal(1.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", IDKarta)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub INVENTURA_DeleteRemovesTheInventoryWithItsRows()
+        Using F = Open()
+            Dim ID As Integer
+            Sectena(F, "7", ID).Dispose()
+            Tool(Find(Of Synaptic_Inventury)(F, "Synaptic_Inventury1"), "mn_Refresh")
+            Nacteno(F)
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Dim Radek = Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID)
+            Grd.Selected.Rows.Clear()
+            Radek.Selected = True
+            Grd.ActiveRow = Radek
+            Dialogs(Sub() Tool(Find(Of Synaptic_Inventury)(F, "Synaptic_Inventury1"), "Delete"), Answer(DialogResult.Yes))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM INVENTURA WHERE ID=@ID", ID)))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM INVENTURA_Sklad WHERE ID_Inventura=@ID", ID)) + CInt(Value("SELECT count(*) FROM INVENTURA_Zapis WHERE ID_Inventura=@ID", ID)))
         End Using
     End Sub
 End Class
