@@ -254,4 +254,34 @@ Public Class InventuraTests
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM INVENTURA_Sklad WHERE ID_Inventura=@ID", ID)) + CInt(Value("SELECT count(*) FROM INVENTURA_Zapis WHERE ID_Inventura=@ID", ID)))
         End Using
     End Sub
+    <Fact>
+    Public Sub INVENTURA_ByGroupsTakesTheGroupsStockAtItsAveragePrice()
+        ' A second product of the group: 30 more at 5, so the group holds 40 at (250 + 150) / 40 = 10.
+        Dim IDProdukt2 = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, ID_Dodavatel) VALUES (2, @ID, N'" & Kod & "-E', -1) SELECT SCOPE_IDENTITY()", IDSkupina))
+        Dim IDKarta2 = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, 30, 5) SELECT SCOPE_IDENTITY()", IDProdukt2))
+        Try
+            Using F = Open()
+                Dim Inv = Nova(F, Sub(Dlg)
+                                      CType(Find(Of Control)(Dlg, "optPoSkupinach"), RadioButton).Checked = True
+                                      Klik(Find(Of Control)(Dlg, "btnAccept"))
+                                  End Sub)
+                Dim ID = CInt(Value("SELECT max(ID) FROM INVENTURA"))
+                Assert.Equal("40|10|-1", CStr(Value("SELECT CAST(Mnozstvi AS varchar) + '|' + CAST(Cena_MJ_Skladova AS varchar) + '|' + CAST(ID_SkladKarta AS varchar) FROM INVENTURA_Sklad WHERE ID_Inventura=@ID AND ID_Produkt=" & IDSkupina, ID)))
+                ' 38 counted by the group's number; 2 missing.
+                Dialogs(Sub() Tool(Find(Of Synaptic_Inventura_Zapis)(Inv, "Synaptic_Inventura_Zapis1"), "Nový"),
+                        Sub(Dlg)
+                            Dim Skupina = Find(Of Core.ctlProductGroup)(Dlg, "CtlProductGroup1")
+                            Skupina.GroupCode = Kod
+                            Skupina.Hledat()
+                            Find(Of Control)(Dlg, "Nm_mnozstvi_Zapis").Text = "38"
+                            Klik(Find(Of Control)(Dlg, "BtnOK"))
+                        End Sub)
+                Dim Rozdily = Find(Of Synaptic_Inventura_Rozdily)(Inv, "Synaptic_Inventura_Rozdily1")
+                Tool(Rozdily, "Aktualizovat")
+                Assert.Equal(-2.0, CDbl(Find(Of UltraGrid)(Rozdily, "Grd").Rows.Cast(Of UltraGridRow).Single().Cells("Rozdil").Value))
+            End Using
+        Finally
+            Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", IDKarta2)
+        End Try
+    End Sub
 End Class

@@ -88,7 +88,8 @@ Public Class ctlProductGroup
         Dim id As Integer = -1
         If rd.Read() Then
             id = CInt(rd("ID"))
-            IDSkupina = CInt(Val(rd("ID_Parent") & ""))
+            ' Kod skupiny (radek bez ID_Parent) vybere skupinu samu.
+            IDSkupina = If(Val(rd("ID_Parent") & "") > 0, CInt(Val(rd("ID_Parent") & "")), id)
         End If
         NETCore.Database.Close(rd, cm)
         iIDPodprodukt = id
