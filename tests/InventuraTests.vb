@@ -1,5 +1,6 @@
 Imports System.Windows.Forms
 Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinEditors
 Imports Infragistics.Win.UltraWinGrid
 Imports IxleZa.Inventura
 
@@ -282,6 +283,23 @@ Public Class InventuraTests
             End Using
         Finally
             Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", IDKarta2)
+        End Try
+    End Sub
+    <Fact>
+    Public Sub INVENTURA_ProtocolIsQueuedOnThePrintServer()
+        Dim IDReport = CInt(Value("INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies) VALUES (29, N'Inventura test', 0, 1); SELECT SCOPE_IDENTITY()"))
+        Try
+            Using F = Open()
+                Dim Inv = Nova(F, Click("btnAccept"))
+                Dim ID = CInt(Value("SELECT max(ID) FROM INVENTURA"))
+                Dialogs(Sub() Klik(Find(Of Control)(Inv, "btnTiskProtokol")), Sub(Dlg)
+                                                                                 Find(Of UltraComboEditor)(Dlg, "cboTiskopis").Value = IDReport
+                                                                                 Find(Of Button)(Dlg, "btnTisk").PerformClick()
+                                                                             End Sub)
+                Assert.Equal(CStr(ID), Value("SELECT ReportQry FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID", IDReport))
+            End Using
+        Finally
+            Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", IDReport)
         End Try
     End Sub
 End Class
