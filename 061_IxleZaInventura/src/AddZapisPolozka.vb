@@ -60,11 +60,10 @@ Public Class AddZapisPolozka
         txtSkladovaCena.ReadOnly = Not Core.CurrentConnection.mdCurrent.User.IsSupervisor
     End Sub
 
-    ''' <summary>Prepise cely radek: produkt, jeho skupinu a kartu ve skladu relace, mnozstvi a cenu.</summary>
+    ''' <summary>Prepise cely radek: produkt, jeho skupinu a kartu ve skladu relace, mnozstvi a zapsanou cenu.</summary>
     Public Sub Ulozit()
         Dim IDKarta As Integer = NETCore.Warehouse.SkladoveKarty.Karta.GetID(Polozka_Produkt1.IDPodprodukt, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, False)
         Dim Cena As Double = NETCore.Database.cSysnum(txtSkladovaCena.Text)
-        If Cena = 0 AndAlso IDKarta > 0 Then Cena = NETCore.Warehouse.SkladoveKarty.Karta.Cena_Skladova(IDKarta)
         Dim c As New SqlClient.SqlCommand("UPDATE INVENTURA_Zapis SET ID_Inventura=@Inventura, ID_Produkt=@Produkt, ID_Podprodukt=@Podprodukt, Mnozstvi=@Mnozstvi, " &
                                           "Mnozstvi_Zapis=@Mnozstvi_Zapis, ID_SkladKarta=@Karta, ID_Pozice=@Pozice, Datum=GetDate(), ID_Uzivatel=@Uzivatel, Poznamka=@Poznamka, " &
                                           "Cena_MJ_Skladova=@Cena WHERE ID=@ID", NETCore.Database.Connection)

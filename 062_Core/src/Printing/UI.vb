@@ -82,6 +82,22 @@ Public Module UI
     ''' Nastaveni tiskopisu IDReport (tiskarna, pocet kopii, kvalita a zdroj papiru) v dialogu;
     ''' OK ho ulozi do jeho radku v PRINT_Report, odkud ho cte SettingForPrint.DocumentSetting.
     ''' </summary>
+    ''' <summary>
+    ''' Tisk zaznamu ID: nahled prvniho tiskopisu skupiny ID_Skupina, vyber radku prvni tabulky
+    ''' sestavy s timto ID. Skupina bez tiskopisu to ohlasi.
+    ''' </summary>
+    Public Sub PrintDialog(ByVal ID_Skupina As Integer, ByVal ID As Integer, ByVal Nazev As String, ByVal Owner As IWin32Window)
+        Dim Tiskopisy As New UltraComboEditor
+        GetList_AvailableDocs(ID_Skupina, Tiskopisy, -1)
+        If Tiskopisy.SelectedItem Is Nothing Then
+            Ixleza.Controls.UI.MsgboxTranslated("Pro tento doklad není k dispozici žádný tiskopis.", MsgBoxStyle.Information, Nothing, "")
+            Exit Sub
+        End If
+        Dim DocID As Integer = CInt(Tiskopisy.SelectedItem.DataValue)
+        Dim Tabulka As String = IO.GetReport(DocID).Database.Tables.Select(Function(t) t.Name).FirstOrDefault
+        Print.NahledTisk(DocID, "{" & Tabulka & ".ID}=" & ID, DocName:=Nazev)
+    End Sub
+
     Public Sub EditReportSeting(ByVal IDReport As Integer)
         Dim S = Global.Core.Setting.SettingForPrint.DocumentSetting(IDReport)
         Dim F As New Form With {.Text = S.DocName, .Width = 360, .Height = 220, .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent}

@@ -5,6 +5,17 @@ Namespace NETCore.Produkty
 Public Class Produkt
     Inherits Core.[Shared].NETCore.Produkty.Produkt
 
+    ''' <summary>True, kdyz se u produktu evidují seriova cisla (SKLAD_Produkty.EvidovatSerioveCisla=1).</summary>
+    Public Shared Function EvidovatSerioveCisla(ByVal IDProdukt As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT count(*) FROM SKLAD_Produkty WHERE ID=@ID AND isnull(EvidovatSerioveCisla,0)=1", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDProdukt)
+            Return CInt(cm.ExecuteScalar) > 0
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
     Private Shared iInterface As IxlezaInterface_Produkty = Nothing
 
     ''' <summary>Rozhrani produktu, ktere pri startu preda MapClasses.</summary>

@@ -24,6 +24,16 @@ Public Class Sklady
             Return S
         End Get
     End Property
+    ''' <summary>True, kdyz je sklad hlavni (IsMainStock=1).</summary>
+    Public Shared Function JeHlavni(ByVal ID As Integer) As Boolean
+        Dim cm As New SqlClient.SqlCommand("SELECT count(*) FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID AND isnull(IsMainStock,0)=1", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return CInt(cm.ExecuteScalar) > 0
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 
     ''' <summary>Hlavni sklad podskladu (jeho ID_Parent); hlavni sklad vrati sam sebe.</summary>
     Public Shared Function IDHlavniSkladPodskladu(ByVal ID As Integer) As Integer

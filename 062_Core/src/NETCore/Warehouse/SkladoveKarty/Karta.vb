@@ -33,10 +33,10 @@ Public Class Karta
         End Get
     End Property
 
-    ''' <summary>Skladova cena za MJ (FIFO_Cena); neexistujici karta ma 0.</summary>
+    ''' <summary>Skladova (prumerna) cena za MJ (Cena_Skladova); neexistujici karta ma 0.</summary>
     Public Shared ReadOnly Property Cena_Skladova(ByVal ID As Integer) As Double
         Get
-            Return Database.cSysnum(Hodnota("SELECT FIFO_Cena FROM SKLAD_Karty WHERE ID=@ID", ID) & "")
+            Return Database.cSysnum(Hodnota("SELECT Cena_Skladova FROM SKLAD_Karty WHERE ID=@ID", ID) & "")
         End Get
     End Property
 
