@@ -83,8 +83,10 @@ GO
 -- Products by group: a group and a supplier's product are both SKLAD_Produkty rows (the
 -- product's ID_Parent is its group); the lists join the group's code and name from here.
 CREATE VIEW std_Produkty AS
-SELECT SKLAD_Produkty.ID, SKLAD_Produkty.Kod_Zbozi, SKLAD_CIS_Nazvy.Nazev AS Nazev_Polozky
-FROM SKLAD_Produkty LEFT JOIN SKLAD_CIS_Nazvy ON SKLAD_CIS_Nazvy.ID = SKLAD_Produkty.ID_Nazev
+SELECT P.ID, P.Kod_Zbozi, N.Nazev AS Nazev_Polozky, S.Nazev AS Sortiment, P.TecDoc_BrandName
+FROM SKLAD_Produkty P
+LEFT JOIN SKLAD_CIS_Nazvy N ON N.ID = P.ID_Nazev
+LEFT JOIN SKLAD_CIS_ProduktoveSkupiny S ON S.ID = P.ID_Sortiment
 GO
 
 ALTER TABLE SKLAD_Produkty ADD

@@ -50,5 +50,40 @@ Public Class UI
         Ciselniky.UI.FillTable("DOKLADY_CIS_Druh_Prijmu", Cbo, Selected, AddEmpty)
     End Sub
 
+    ''' <summary>Druh pohybu skladoveho dokladu (DOKLADY_Prijemky.ID_Typ): prijem, vydej nebo prevod.</summary>
+    Public Shared Function StcokDocumentType(ByVal ID As Integer) As Enums.DruhPohybu
+        Dim cm As New SqlCommand("SELECT ID_Typ FROM DOKLADY_Prijemky WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return CType(CInt(Val(cm.ExecuteScalar & "")), Enums.DruhPohybu)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Porovnatelny klic pozice: osm casti pozice (sektor, patro, ulice, rada, regal, police,
+    ''' oddil, police oddilu), kazda zleva doplnena nulami na 6 znaku (delsi jen poslednich 6).
+    ''' Bez pozice (ID &lt; 1) da prazdny retezec.
+    ''' </summary>
+    Public Shared Function ComparableDynamicPosition(ByVal IDPozice As Integer) As String
+        If IDPozice < 1 Then Return ""
+        Dim cm As New SqlCommand("SELECT Sektor, Patro, Ulice, Rada, Regal, Police, Oddil, OddilPolice FROM SKLAD_CIS_Pozice WHERE ID=@ID", Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            cm.Parameters.AddWithValue("@ID", IDPozice)
+            rd = cm.ExecuteReader
+            If Not rd.Read Then Return ""
+            Dim Klic As String = ""
+            For i As Integer = 0 To 7
+                Dim Cast As String = "000000" & rd(i) & ""
+                Klic &= Cast.Substring(Cast.Length - 6)
+            Next
+            Return Klic
+        Finally
+            Database.Close(rd, cm)
+        End Try
+    End Function
+
 End Class
 End Namespace

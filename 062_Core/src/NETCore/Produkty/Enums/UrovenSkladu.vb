@@ -15,5 +15,7 @@ Public Enum UrovenSkladu
     Skupina3 = 3
     ''' <summary>Samostatne pravidlo mimo strukturu skladu.</summary>
     Oddelena = 5
+    ''' <summary>Bez urovne (inventura bez omezeni na skupinu).</summary>
+    NEDEFINOVANO = 0
 End Enum
 End Namespace
