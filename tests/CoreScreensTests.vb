@@ -26,12 +26,12 @@ Public Class CoreScreensTests
     End Function
 
     ''' <summary>Runs Action, which opens the edit dialog modally; Fill gets the open dialog.</summary>
-    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.FrmUpravaZaznamu))
+    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.EditorZaznamu))
         Dim Done As Boolean = False
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
                                       If Done Then Return
-                                      Dim Dlg = Application.OpenForms.OfType(Of Core.FrmUpravaZaznamu).LastOrDefault()
+                                      Dim Dlg = Application.OpenForms.OfType(Of Core.EditorZaznamu).LastOrDefault()
                                       If Dlg Is Nothing OrElse Not Dlg.Visible Then Return
                                       Done = True
                                       Fill(Dlg)
@@ -83,13 +83,15 @@ Public Class CoreScreensTests
         Find(Of Button)(d, "BtnOK").PerformClick()
     End Sub
 
+    ''' <summary>Clicks a list's tool button (Nastroje) or a form's button.</summary>
     Private Shared Sub Click(f As Form, Name As String)
-        Find(Of Button)(f, Name).PerformClick()
+        Dim Nastroje = f.Controls.Find("Nastroje", True).OfType(Of ToolStrip).FirstOrDefault()
+        If Nastroje IsNot Nothing AndAlso Nastroje.Items.ContainsKey(Name) Then Nastroje.Items(Name).PerformClick() Else Find(Of Button)(f, Name).PerformClick()
         Application.DoEvents()
     End Sub
 
     Private Shared Function Grid(f As Form) As UltraGrid
-        Return Find(Of UltraGrid)(f, "Grid")
+        Return Find(Of UltraGrid)(f, "Grd")
     End Function
 
     Private Shared Function Row(f As Form, ID As Integer) As UltraGridRow
@@ -102,7 +104,7 @@ Public Class CoreScreensTests
     End Sub
 
     Private Shared Sub Search(f As Form, Text As String)
-        Dim c = Find(Of Core.IxlezaCaption)(f, "Caption")
+        Dim c = Find(Of Core.IxlezaCaption)(f, "IxlezaCaption1")
         c.SearchText = Text
         Find(Of Button)(c, "BtnSearch").PerformClick()
         Application.DoEvents()
@@ -114,10 +116,10 @@ Public Class CoreScreensTests
         Value("DELETE UCTO_Predkontace WHERE Cislo IN (N'999901', N'999902')")
         Using F = Open(New Core.NETCore.Accounting.GUI.FrmUctoPredkontaceEditor)
             WithDialog(Sub() Click(F, "BtnNovy"), Sub(d)
-                                                      Find(Of TextBox)(d, "TxtCislo").Text = "999901"
-                                                      Find(Of TextBox)(d, "TxtNazev").Text = "Zkušební účet"
-                                                      Find(Of ComboBox)(d, "CboID_TypUctu").SelectedIndex = 1
-                                                      Find(Of CheckBox)(d, "ChkInventarizovat").Checked = True
+                                                      Find(Of TextBox)(d, "Cislo").Text = "999901"
+                                                      Find(Of TextBox)(d, "Nazev").Text = "Zkušební účet"
+                                                      Find(Of ComboBox)(d, "ID_TypUctu").SelectedIndex = 1
+                                                      Find(Of CheckBox)(d, "Inventarizovat").Checked = True
                                                       Ok(d)
                                                   End Sub)
             Dim ID = CInt(Value("SELECT ID FROM UCTO_Predkontace WHERE Cislo=N'999901'"))
@@ -129,14 +131,14 @@ Public Class CoreScreensTests
 
             SelectRow(F, ID)
             WithDialog(Sub() Click(F, "BtnUpravit"), Sub(d)
-                                                         Find(Of TextBox)(d, "TxtCislo").Text = "999902"
+                                                         Find(Of TextBox)(d, "Cislo").Text = "999902"
                                                          Ok(d)
                                                      End Sub)
             Assert.Equal("999902", Value("SELECT Cislo FROM UCTO_Predkontace WHERE ID=@ID", ID))
 
             Search(F, "9999")
             SelectRow(F, ID)
-            Confirm(Sub() Click(F, "BtnSmazat"))
+            Confirm(Sub() Click(F, "BtnOdstranit"))
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM UCTO_Predkontace WHERE ID=@ID", ID)))
             Assert.Null(Row(F, ID))
         End Using
@@ -149,7 +151,7 @@ Public Class CoreScreensTests
             Using F = Open(New Core.NETCore.Accounting.GUI.FrmUctoPredkontaceEditor)
                 Dim Chyba As String = Nothing
                 WithDialog(Sub() Click(F, "BtnNovy"), Sub(d)
-                                                          Find(Of TextBox)(d, "TxtCislo").Text = "999903"
+                                                          Find(Of TextBox)(d, "Cislo").Text = "999903"
                                                           Ok(d)
                                                           Chyba = Find(Of Label)(d, "LblChyba").Text
                                                           Find(Of Button)(d, "BtnStorno").PerformClick()
@@ -170,12 +172,12 @@ Public Class CoreScreensTests
             Using F = Open(New Core.FrmSeznamUhrad)
                 Dim Chyba As String = Nothing
                 WithDialog(Sub() Click(F, "BtnNovy"), Sub(d)
-                                                          Find(Of TextBox)(d, "TxtCislo_Dokladu").Text = "FV-UHR-0"
+                                                          Find(Of TextBox)(d, "Cislo_Dokladu").Text = "FV-UHR-0"
                                                           Ok(d)
                                                           Chyba = Find(Of Label)(d, "LblChyba").Text
-                                                          Find(Of TextBox)(d, "TxtCislo_Dokladu").Text = "FV-UHR-1"
-                                                          Find(Of DateTimePicker)(d, "DteDatum").Value = New Date(2026, 5, 20)
-                                                          Find(Of NumericUpDown)(d, "NumCastka").Value = 1500.5D
+                                                          Find(Of TextBox)(d, "Cislo_Dokladu").Text = "FV-UHR-1"
+                                                          Find(Of DateTimePicker)(d, "Datum").Value = New Date(2026, 5, 20)
+                                                          Find(Of TextBox)(d, "Castka").Text = "1500,5"
                                                           Ok(d)
                                                       End Sub)
                 Assert.Equal("Doklad FV-UHR-0 neexistuje.", Chyba)
@@ -189,13 +191,13 @@ Public Class CoreScreensTests
 
                 SelectRow(F, ID)
                 WithDialog(Sub() Click(F, "BtnUpravit"), Sub(d)
-                                                             Find(Of NumericUpDown)(d, "NumCastka").Value = 1000D
+                                                             Find(Of TextBox)(d, "Castka").Text = "1000"
                                                              Ok(d)
                                                          End Sub)
                 Assert.Equal(1000D, CDec(Value("SELECT Castka FROM DOKLADY_Uhrady WHERE ID=@ID", ID)))
 
                 SelectRow(F, ID)
-                Confirm(Sub() Click(F, "BtnSmazat"))
+                Confirm(Sub() Click(F, "BtnOdstranit"))
                 Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Uhrady WHERE ID=@ID", ID)))
             End Using
         Finally
@@ -212,9 +214,9 @@ Public Class CoreScreensTests
         Try
             Using F = Open(New Core.Editor_Nazvoslovi)
                 WithDialog(Sub() Click(F, "BtnNovy"), Sub(d)
-                                                          Find(Of TextBox)(d, "TxtNazev").Text = "Destička názvosloví"
-                                                          Dim Cbo = Find(Of ComboBox)(d, "CboID_Sortiment")
-                                                          Cbo.SelectedItem = Cbo.Items.Cast(Of KeyValuePair(Of Integer, String)).Single(Function(p) p.Key = IDSortiment)
+                                                          Find(Of TextBox)(d, "Nazev").Text = "Destička názvosloví"
+                                                          Dim Cbo = Find(Of ComboBox)(d, "ID_Sortiment")
+                                                          Cbo.SelectedValue = IDSortiment
                                                           Ok(d)
                                                       End Sub)
                 Dim ID = CInt(Value("SELECT ID FROM SKLAD_CIS_Nazvy WHERE Nazev=N'Destička názvosloví' AND ID_Sortiment=@ID", IDSortiment))
@@ -225,18 +227,18 @@ Public Class CoreScreensTests
 
                 SelectRow(F, ID)
                 WithDialog(Sub() Click(F, "BtnUpravit"), Sub(d)
-                                                             Find(Of TextBox)(d, "TxtNazev").Text = "Destičky názvosloví"
+                                                             Find(Of TextBox)(d, "Nazev").Text = "Destičky názvosloví"
                                                              Ok(d)
                                                          End Sub)
                 Assert.Equal("Destičky názvosloví", Row(F, ID).Cells("Nazev").Value)
 
                 SelectRow(F, ID)
-                Confirm(Sub() Click(F, "BtnSmazat"))
+                Confirm(Sub() Click(F, "BtnOdstranit"))
                 Assert.Null(Row(F, ID))
 
                 ' A product has this name: it is not deleted, and the user is told why.
                 SelectRow(F, IDPouzity)
-                Assert.True(WithMessage(Sub() Click(F, "BtnSmazat")))
+                Assert.True(WithMessage(Sub() Click(F, "BtnOdstranit")))
                 Assert.Equal(1, CInt(Value("SELECT count(*) FROM SKLAD_CIS_Nazvy WHERE ID=@ID", IDPouzity)))
             End Using
         Finally
@@ -250,9 +252,9 @@ Public Class CoreScreensTests
         Try
             Using F = Open(New Core.FrmStrukturaSkladu)
                 WithDialog(Sub() Click(F, "BtnNovy"), Sub(d)
-                                                          Find(Of TextBox)(d, "TxtSkupina").Text = "Podvozek SSK"
-                                                          Find(Of TextBox)(d, "TxtPodskupina").Text = "Tlumiče SSK"
-                                                          Find(Of TextBox)(d, "TxtSortiment").Text = "Plynové SSK"
+                                                          Find(Of TextBox)(d, "Skupina").Text = "Podvozek SSK"
+                                                          Find(Of TextBox)(d, "Podskupina").Text = "Tlumiče SSK"
+                                                          Find(Of TextBox)(d, "Sortiment").Text = "Plynové SSK"
                                                           Ok(d)
                                                       End Sub)
                 Dim ID = CInt(Value("SELECT ID FROM SKLAD_CIS_Sortimenty WHERE Nazev=N'Plynové SSK'"))
@@ -264,7 +266,7 @@ Public Class CoreScreensTests
                 Search(F, "SSK")
                 SelectRow(F, ID)
                 WithDialog(Sub() Click(F, "BtnUpravit"), Sub(d)
-                                                             Find(Of TextBox)(d, "TxtPodskupina").Text = "Pružiny SSK"
+                                                             Find(Of TextBox)(d, "Podskupina").Text = "Pružiny SSK"
                                                              Ok(d)
                                                          End Sub)
                 Assert.Equal(1, CInt(Value("SELECT count(*) FROM SKLAD_CIS_ProduktoveSkupiny WHERE Nazev=N'Podvozek SSK'")))
@@ -272,7 +274,7 @@ Public Class CoreScreensTests
                 Assert.Equal("Podvozek SSK", Row(F, ID).Cells("Skupina").Value)
 
                 SelectRow(F, ID)
-                Confirm(Sub() Click(F, "BtnSmazat"))
+                Confirm(Sub() Click(F, "BtnOdstranit"))
                 Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_CIS_Sortimenty WHERE ID=@ID", ID)))
             End Using
         Finally
@@ -286,10 +288,10 @@ Public Class CoreScreensTests
         Value("INSERT INTO BI_MonthPlan (ID_Stredisko, [Year], [Month], PlanValue, PlanProfit, PlanServices) VALUES (@ID, 2026, 1, 100000, 20000, 5000), (@ID, 2026, 2, 150000, 30000, 0)", IDStredisko)
         Try
             Using F = Open(New Core.frmBIReport)
-                Assert.False(Find(Of Button)(F, "BtnNovy").Visible)
+                Assert.False(Find(Of ToolStrip)(F, "Nastroje").Items("BtnNovy").Visible)
                 Search(F, "Středisko BI")
                 Assert.Equal(2, Grid(F).Rows.Count)
-                Dim Sum = Find(Of Core.IxleZaGrid)(F, "Grid").SummaryFields.Single(Function(s) s.ColumnKey = "PlanValue")
+                Dim Sum = Find(Of Core.IxleZaGrid)(F, "Grd").SummaryFields.Single(Function(s) s.ColumnKey = "PlanValue")
                 Assert.Equal(250000D, CDec(Sum.Value))
             End Using
         Finally
@@ -311,7 +313,7 @@ Public Class CoreScreensTests
                 SelectRow(F, ID)
                 Dim Vysledek As String = Nothing
                 WithDialog(Sub() Click(F, "BtnUpravit"), Sub(d)
-                                                             Vysledek = Find(Of TextBox)(d, "TxtVysledek").Text
+                                                             Vysledek = Find(Of TextBox)(d, "Vysledek").Text
                                                              Ok(d)
                                                          End Sub)
                 Assert.Equal("Načteno 12 karet", Vysledek)
@@ -327,8 +329,8 @@ Public Class CoreScreensTests
         Try
             Using F = Open(New Core.FrmPeriodLocking)
                 WithDialog(Sub() Click(F, "BtnNovy"), Sub(d)
-                                                          Find(Of NumericUpDown)(d, "NumRok").Value = 2031
-                                                          Find(Of NumericUpDown)(d, "NumMesic").Value = 3
+                                                          Find(Of TextBox)(d, "Rok").Text = "2031"
+                                                          Find(Of TextBox)(d, "Mesic").Text = "3"
                                                           Ok(d)
                                                       End Sub)
                 Dim ID = CInt(Value("SELECT ID FROM PERIODY_Uzamceni WHERE Rok=2031 AND Mesic=3"))
@@ -339,8 +341,8 @@ Public Class CoreScreensTests
 
                 Dim Chyba As String = Nothing
                 WithDialog(Sub() Click(F, "BtnNovy"), Sub(d)
-                                                          Find(Of NumericUpDown)(d, "NumRok").Value = 2031
-                                                          Find(Of NumericUpDown)(d, "NumMesic").Value = 3
+                                                          Find(Of TextBox)(d, "Rok").Text = "2031"
+                                                          Find(Of TextBox)(d, "Mesic").Text = "3"
                                                           Ok(d)
                                                           Chyba = Find(Of Label)(d, "LblChyba").Text
                                                           Find(Of Button)(d, "BtnStorno").PerformClick()
@@ -348,7 +350,7 @@ Public Class CoreScreensTests
                 Assert.Equal("Měsíc už je uzamčen.", Chyba)
 
                 SelectRow(F, ID)
-                Confirm(Sub() Click(F, "BtnSmazat"))
+                Confirm(Sub() Click(F, "BtnOdstranit"))
                 Assert.False(Core.Periody.Overovani.Uzamceno(IDDoklad))
             End Using
         Finally

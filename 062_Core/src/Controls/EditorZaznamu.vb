@@ -3,7 +3,8 @@ Imports System.Globalization
 ''' <summary>
 ''' Dialog pro upravu jednoho zaznamu seznamu (SeznamTabulkyForm): pro kazde pole popisek a
 ''' ovladac podle typu (text, cislo, datum, ano/ne, vyber ze seznamu, heslo). Ovladac nese jmeno
-''' klice sveho pole. Hodnoty vraci Upravit, nebo Nothing, kdyz uzivatel dialog zrusi.
+''' klice sveho pole. Hodnoty vraci Upravit, nebo Nothing, kdyz uzivatel dialog zrusi. Kontrola
+''' dostane dialog a vrati text chyby; s chybou dialog zustane otevreny a chybu ukaze (LblChyba).
 ''' </summary>
 Public Class EditorZaznamu
     Inherits Form
@@ -19,13 +20,17 @@ Public Class EditorZaznamu
 
     ''' <summary>
     ''' Upravovane pole: Klic je sloupec dotazu seznamu i jmeno ovladace; u Vyber je Seznam dotaz
-    ''' vracejici ID a text polozky.
+    ''' vracejici ID a text polozky, nebo Polozky pevny seznam ID - text; Povinne vybere bez hodnoty
+    ''' prvni polozku. MaxDelka omezuje text.
     ''' </summary>
     Public Class Pole
         Public Property Klic As String
         Public Property Popisek As String
         Public Property Typ As TypPole
         Public Property Seznam As String
+        Public Property Polozky As IDictionary(Of Integer, String)
+        Public Property Povinne As Boolean
+        Public Property MaxDelka As Integer
 
         Public Sub New(ByVal Klic As String, ByVal Popisek As String, Optional ByVal Typ As TypPole = TypPole.Text, Optional ByVal Seznam As String = "")
             Me.Klic = Klic
@@ -38,6 +43,11 @@ Public Class EditorZaznamu
     Private ReadOnly iPole As List(Of Pole)
     Private ReadOnly iPuvodni As IDictionary(Of String, Object)
     Private ReadOnly Ovladace As New Dictionary(Of String, Control)
+    Private ReadOnly LblChyba As New Label With {.Name = "LblChyba", .ForeColor = Color.Red, .AutoSize = True}
+    Private WithEvents BtnOK As New Button With {.Name = "BtnOK", .Text = "OK"}
+
+    ''' <summary>Vraci text chyby, nebo "" kdyz lze ulozit.</summary>
+    Public Property Kontrola As Func(Of EditorZaznamu, String)
 
     Public Sub New(ByVal Titulek As String, ByVal Pole As List(Of Pole), ByVal Hodnoty As IDictionary(Of String, Object))
         iPole = Pole
@@ -59,16 +69,23 @@ Public Class EditorZaznamu
                     c = New CheckBox
                 Case TypPole.Vyber
                     Dim cb As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
-                    Dim da As New SqlDataAdapter(p.Seznam, NETCore.Database.Connection)
-                    Dim dt As New DataTable
-                    da.Fill(dt)
-                    NETCore.Database.Close(da)
-                    cb.DataSource = dt
-                    cb.ValueMember = dt.Columns(0).ColumnName
-                    cb.DisplayMember = dt.Columns(1).ColumnName
+                    If p.Polozky IsNot Nothing Then
+                        cb.DataSource = p.Polozky.ToList()
+                        cb.ValueMember = "Key"
+                        cb.DisplayMember = "Value"
+                    Else
+                        Dim da As New SqlDataAdapter(p.Seznam, NETCore.Database.Connection)
+                        Dim dt As New DataTable
+                        da.Fill(dt)
+                        NETCore.Database.Close(da)
+                        cb.DataSource = dt
+                        cb.ValueMember = dt.Columns(0).ColumnName
+                        cb.DisplayMember = dt.Columns(1).ColumnName
+                    End If
                     c = cb
                 Case Else
                     c = New TextBox With {.UseSystemPasswordChar = (p.Typ = TypPole.Heslo)}
+                    If p.MaxDelka > 0 Then CType(c, TextBox).MaxLength = p.MaxDelka
             End Select
             c.Name = p.Klic
             c.SetBounds(150, y, 230, 20)
@@ -76,12 +93,13 @@ Public Class EditorZaznamu
             Ovladace(p.Klic) = c
             y += 28
         Next
-        Dim ok As New Button With {.Name = "BtnOK", .Text = "OK", .DialogResult = DialogResult.OK}
+        LblChyba.Location = New Point(12, y + 3)
+        y += 22
         Dim storno As New Button With {.Name = "BtnStorno", .Text = "Storno", .DialogResult = DialogResult.Cancel}
-        ok.SetBounds(224, y + 6, 75, 23)
+        BtnOK.SetBounds(224, y + 6, 75, 23)
         storno.SetBounds(305, y + 6, 75, 23)
-        Controls.AddRange(New Control() {ok, storno})
-        AcceptButton = ok
+        Controls.AddRange(New Control() {LblChyba, BtnOK, storno})
+        AcceptButton = BtnOK
         CancelButton = storno
         ClientSize = New Size(392, y + 40)
     End Sub
@@ -96,7 +114,7 @@ Public Class EditorZaznamu
             Dim v As Object = Nothing
             If iPuvodni IsNot Nothing AndAlso iPuvodni.ContainsKey(p.Klic) Then v = iPuvodni(p.Klic)
             If v Is Nothing OrElse IsDBNull(v) Then
-                If p.Typ = TypPole.Vyber Then CType(c, ComboBox).SelectedIndex = -1
+                If p.Typ = TypPole.Vyber Then CType(c, ComboBox).SelectedIndex = If(p.Povinne AndAlso CType(c, ComboBox).Items.Count > 0, 0, -1)
                 Continue For
             End If
             Select Case p.Typ
@@ -131,6 +149,13 @@ Public Class EditorZaznamu
             Return h
         End Get
     End Property
+
+    Private Sub BtnOK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnOK.Click
+        Dim Chyba As String = ""
+        If Kontrola IsNot Nothing Then Chyba = Kontrola(Me)
+        LblChyba.Text = Chyba
+        If Chyba = "" Then DialogResult = DialogResult.OK
+    End Sub
 
     ''' <summary>Cislo s desetinnou carkou i teckou; prazdny nebo necitelny text je DBNull.</summary>
     Private Shared Function Cislo(ByVal Text As String) As Object

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Seznam zaznamu jedne tabulky: titulek s hledanim (IxlezaCaption) nad mrizkou (IxleZaGrid) a
 ''' tlacitka Nový, Upravit, Odstranit. Potomek dodava dotaz seznamu (sloupec ID), pole editoru
-''' (EditorZaznamu), zapis a odstraneni; bez poli editoru seznam jen zobrazuje a hleda.
+''' (EditorZaznamu), zapis a odstraneni; bez poli editoru seznam jen zobrazuje a hleda. Vlastni
+''' editor (jiny nadpis, pole, kontrola) da potomek v Editor, vlastni odstraneni v Smazat.
 ''' </summary>
 Public MustInherit Class SeznamTabulkyForm
     Inherits Ixleza.Controls.IForm
@@ -13,13 +14,14 @@ Public MustInherit Class SeznamTabulkyForm
     Protected WithEvents BtnUpravit As New ToolStripButton("Upravit") With {.Name = "BtnUpravit"}
     Protected WithEvents BtnOdstranit As New ToolStripButton("Odstranit") With {.Name = "BtnOdstranit"}
 
-    Protected Sub New(ByVal Titulek As String)
+    Protected Sub New(ByVal Titulek As String, Optional ByVal Popis As String = "")
         MyBase.New()
         Me.Text = Titulek
         Me.Name = Me.GetType.Name
         Me.ClientSize = New Size(800, 500)
         IxlezaCaption1.Name = "IxlezaCaption1"
         IxlezaCaption1.Caption = Titulek
+        If Popis <> "" Then IxlezaCaption1.Description = Popis
         IxlezaCaption1.Dock = DockStyle.Top
         IxlezaCaption1.ViewDate = False
         IxlezaCaption1.NavigatedGrid = Grd
@@ -65,11 +67,47 @@ Public MustInherit Class SeznamTabulkyForm
             Return Pole() IsNot Nothing
         End Get
     End Property
+
+    ''' <summary>Lze pridavat zaznamy.</summary>
+    Protected Overridable ReadOnly Property LzePridat As Boolean
+        Get
+            Return Pole() IsNot Nothing
+        End Get
+    End Property
+
+    ''' <summary>Lze upravovat zaznamy.</summary>
+    Protected Overridable ReadOnly Property LzeUpravit As Boolean
+        Get
+            Return Pole() IsNot Nothing
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Editor zaznamu ID (0 = novy): pole Pole() s hodnotami radku seznamu; Nothing = bez editoru.
+    ''' </summary>
+    Protected Overridable Function Editor(ByVal ID As Integer) As EditorZaznamu
+        If Pole() Is Nothing Then Return Nothing
+        Dim Puvodni As New Dictionary(Of String, Object)
+        Dim Radky() As DataRow = If(ID = 0, New DataRow() {}, Grd.iDataSet.Tables(0).Select("ID=" & ID))
+        If Radky.Length > 0 Then
+            For Each c As DataColumn In Radky(0).Table.Columns
+                Puvodni(c.ColumnName) = Radky(0)(c)
+            Next
+        End If
+        Return New EditorZaznamu(Me.Text, Pole(), Puvodni)
+    End Function
+
+    ''' <summary>Po potvrzeni uzivatelem odstrani zaznam; vraci True, kdyz se ma seznam nacist znovu.</summary>
+    Protected Overridable Function Smazat(ByVal ID As Integer) As Boolean
+        If Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit vybraný záznam?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Me.Text, "") <> MsgBoxResult.Yes Then Return False
+        Odstranit(ID)
+        Return True
+    End Function
 #End Region
 
     Private Sub Me_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-        BtnNovy.Visible = Pole() IsNot Nothing
-        BtnUpravit.Visible = BtnNovy.Visible
+        BtnNovy.Visible = LzePridat
+        BtnUpravit.Visible = LzeUpravit
         BtnOdstranit.Visible = LzeOdstranit
         Nacist()
     End Sub
@@ -81,27 +119,23 @@ Public MustInherit Class SeznamTabulkyForm
 
     ''' <summary>Novy zaznam z prazdneho editoru.</summary>
     Public Sub Novy()
-        If Pole() Is Nothing Then Exit Sub
-        Zapsat(0, New Dictionary(Of String, Object))
+        If Not LzePridat Then Exit Sub
+        Zapsat(0)
     End Sub
 
     ''' <summary>Uprava vybraneho zaznamu; editor ukaze jeho hodnoty ze seznamu.</summary>
     Public Sub Upravit()
         Dim ID As Integer = Grd.SelectedID
-        If ID = 0 OrElse Pole() Is Nothing Then Exit Sub
-        Dim Puvodni As New Dictionary(Of String, Object)
-        Dim Radky() As DataRow = Grd.iDataSet.Tables(0).Select("ID=" & ID)
-        If Radky.Length > 0 Then
-            For Each c As DataColumn In Radky(0).Table.Columns
-                Puvodni(c.ColumnName) = Radky(0)(c)
-            Next
-        End If
-        Zapsat(ID, Puvodni)
+        If ID = 0 OrElse Not LzeUpravit Then Exit Sub
+        Zapsat(ID)
     End Sub
 
-    Private Sub Zapsat(ByVal ID As Integer, ByVal Puvodni As Dictionary(Of String, Object))
-        Dim h As Dictionary(Of String, Object) = EditorZaznamu.Upravit(Me, Me.Text, Pole(), Puvodni)
-        If h Is Nothing Then Exit Sub
+    Private Sub Zapsat(ByVal ID As Integer)
+        Dim h As Dictionary(Of String, Object)
+        Using f As EditorZaznamu = Editor(ID)
+            If f Is Nothing OrElse f.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            h = f.Hodnoty
+        End Using
         Try
             If Not Ulozit(ID, h) Then Exit Sub
         Catch ex As Exception
@@ -114,9 +148,8 @@ Public MustInherit Class SeznamTabulkyForm
     Public Sub OdstranitVybrany()
         Dim ID As Integer = Grd.SelectedID
         If ID = 0 OrElse Not LzeOdstranit Then Exit Sub
-        If Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit vybraný záznam?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Me.Text, "") <> MsgBoxResult.Yes Then Exit Sub
         Try
-            Odstranit(ID)
+            If Not Smazat(ID) Then Exit Sub
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try

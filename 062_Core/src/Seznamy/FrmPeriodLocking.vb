@@ -3,14 +3,13 @@
 ''' měsíce (měsíc se zamyká jednou), odemčení smazáním; kdo a kdy zamkl.
 ''' </summary>
 Public Class FrmPeriodLocking
-    Inherits SeznamTabulky
+    Inherits SeznamTabulkyForm
 
     Public Sub New()
         MyBase.New("Uzávěrka období", "Uzamčené měsíce")
-        BtnUpravit.Visible = False
         BtnNovy.Text = "Uzamknout"
-        BtnSmazat.Text = "Odemknout"
-        Caption.AddSearchColumn("Rok", "Obdobi")
+        BtnOdstranit.Text = "Odemknout"
+        IxlezaCaption1.AddSearchColumn("Rok", "Obdobi")
     End Sub
 
     Protected Overrides Function Dotaz() As String
@@ -20,23 +19,36 @@ Public Class FrmPeriodLocking
                "FROM PERIODY_Uzamceni LEFT JOIN v_UZIVATELE_Jmeno ON v_UZIVATELE_Jmeno.ID=PERIODY_Uzamceni.ID_Uzivatel"
     End Function
 
-    Protected Overrides Function Novy() As Boolean
+    Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
+        Return New List(Of EditorZaznamu.Pole) From {
+            New EditorZaznamu.Pole("Rok", "Rok", EditorZaznamu.TypPole.Cislo),
+            New EditorZaznamu.Pole("Mesic", "Měsíc", EditorZaznamu.TypPole.Cislo)}
+    End Function
+
+    Protected Overrides ReadOnly Property LzeUpravit As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
+    Protected Overrides Function Editor(ByVal ID As Integer) As EditorZaznamu
         Dim Predchozi As Date = Today.AddMonths(-1)
-        Using f As New FrmUpravaZaznamu("Uzamknout měsíc")
-            f.PridatCislo("Rok", "Rok", Predchozi.Year)
-            f.PridatCislo("Mesic", "Měsíc", Predchozi.Month)
-            f.Kontrola = Function(d)
-                             Dim Mesic As Integer = CInt(d.Hodnota("Mesic"))
-                             If Mesic < 1 OrElse Mesic > 12 Then Return "Měsíc je 1 až 12."
-                             If CInt(d.Hodnota("Rok")) < 1900 OrElse CInt(d.Hodnota("Rok")) > 9999 Then Return "Zadejte rok."
-                             If Periody.Overovani.Uzamceno(New Date(CInt(d.Hodnota("Rok")), Mesic, 1)) Then Return "Měsíc už je uzamčen."
-                             Return ""
-                         End Function
-            If Not f.Potvrdit() Then Return False
-            Hodnota("INSERT INTO PERIODY_Uzamceni (Rok, Mesic, ID_Uzivatel, Datum) VALUES (@P0, @P1, @P2, getdate())",
-                    CInt(f.Hodnota("Rok")), CInt(f.Hodnota("Mesic")), Core.CurrentConnection.mdCurrent.User.ID)
-            Return True
-        End Using
+        Dim f As New EditorZaznamu("Uzamknout měsíc", Pole(), New Dictionary(Of String, Object) From {{"Rok", Predchozi.Year}, {"Mesic", Predchozi.Month}})
+        f.Kontrola = Function(d)
+                         Dim Mesic As Integer = CInt(Val(d.Hodnoty("Mesic") & ""))
+                         If Mesic < 1 OrElse Mesic > 12 Then Return "Měsíc je 1 až 12."
+                         Dim Rok As Integer = CInt(Val(d.Hodnoty("Rok") & ""))
+                         If Rok < 1900 OrElse Rok > 9999 Then Return "Zadejte rok."
+                         If Periody.Overovani.Uzamceno(New Date(Rok, Mesic, 1)) Then Return "Měsíc už je uzamčen."
+                         Return ""
+                     End Function
+        Return f
+    End Function
+
+    Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
+        Prikaz("INSERT INTO PERIODY_Uzamceni (Rok, Mesic, ID_Uzivatel, Datum) VALUES (@P0, @P1, @P2, getdate())",
+               CInt(h("Rok")), CInt(h("Mesic")), Core.CurrentConnection.mdCurrent.User.ID)
+        Return True
     End Function
 
     Protected Overrides Function Smazat(ByVal ID As Integer) As Boolean

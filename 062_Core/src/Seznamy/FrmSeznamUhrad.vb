@@ -4,15 +4,15 @@
 ''' nová úhrada k dokladu zadanému číslem, úprava data a částky, smazání.
 ''' </summary>
 Public Class FrmSeznamUhrad
-    Inherits SeznamTabulky
+    Inherits SeznamTabulkyForm
 
     Public Sub New()
         MyBase.New("Úhrady", "Úhrady dokladů")
-        Caption.AddSearchColumn("Číslo dokladu", "Cislo_Dokladu")
-        Caption.AddSearchColumn("Partner", "Partner")
-        Caption.AddDateColumn("Datum úhrady", "Datum")
-        Caption.ViewDate = True
-        Grid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "Castka", IxleZaGrid.SummaryField.SummaryFormat.Currency)
+        IxlezaCaption1.AddSearchColumn("Číslo dokladu", "Cislo_Dokladu")
+        IxlezaCaption1.AddSearchColumn("Partner", "Partner")
+        IxlezaCaption1.AddDateColumn("Datum úhrady", "Datum")
+        IxlezaCaption1.ViewDate = True
+        Grd.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "Castka", IxleZaGrid.SummaryField.SummaryFormat.Currency)
     End Sub
 
     Protected Overrides Function Dotaz() As String
@@ -22,32 +22,39 @@ Public Class FrmSeznamUhrad
                "LEFT JOIN V_KONTAKTY_NAZEV ON V_KONTAKTY_NAZEV.ID=DOKLADY.ID_Kontakt"
     End Function
 
-    Protected Overrides Function Novy() As Boolean
-        Using f As New FrmUpravaZaznamu("Nová úhrada")
-            f.PridatText("Cislo_Dokladu", "Číslo dokladu", "")
-            f.PridatDatum("Datum", "Datum úhrady", Today)
-            f.PridatCislo("Castka", "Částka", 0, 2)
-            f.Kontrola = Function(d) If(IDDokladu(CStr(d.Hodnota("Cislo_Dokladu"))) > 0, "", "Doklad " & CStr(d.Hodnota("Cislo_Dokladu")) & " neexistuje.")
-            If Not f.Potvrdit() Then Return False
-            Hodnota("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka) VALUES (@P0, @P1, @P2)",
-                    IDDokladu(CStr(f.Hodnota("Cislo_Dokladu"))), f.Hodnota("Datum"), f.Hodnota("Castka"))
-            Return True
-        End Using
+    ''' <summary>Pole úpravy; nová úhrada má navíc číslo dokladu.</summary>
+    Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
+        Return New List(Of EditorZaznamu.Pole) From {
+            New EditorZaznamu.Pole("Datum", "Datum úhrady", EditorZaznamu.TypPole.Datum),
+            New EditorZaznamu.Pole("Castka", "Částka", EditorZaznamu.TypPole.Cislo)}
+    End Function
+
+    Protected Overrides Function Editor(ByVal ID As Integer) As EditorZaznamu
+        If ID > 0 Then
+            Dim u As EditorZaznamu = MyBase.Editor(ID)
+            u.Text = "Úhrada dokladu " & Grd.SelectedValue("Cislo_Dokladu")
+            Return u
+        End If
+        Dim p As List(Of EditorZaznamu.Pole) = Pole()
+        p.Insert(0, New EditorZaznamu.Pole("Cislo_Dokladu", "Číslo dokladu"))
+        Dim f As New EditorZaznamu("Nová úhrada", p, New Dictionary(Of String, Object) From {{"Datum", Today}, {"Castka", 0}})
+        f.Kontrola = Function(d) If(IDDokladu(d.Hodnoty("Cislo_Dokladu") & "") > 0, "", "Doklad " & d.Hodnoty("Cislo_Dokladu") & " neexistuje.")
+        Return f
     End Function
 
     Private Shared Function IDDokladu(ByVal Cislo As String) As Integer
         If Cislo = "" Then Return 0
-        Return CInt(Val(Hodnota("SELECT min(ID) FROM DOKLADY WHERE Cislo_Dokladu=@P0", Cislo) & ""))
+        Return CInt(Val(Prikaz("SELECT min(ID) FROM DOKLADY WHERE Cislo_Dokladu=@P0", Cislo) & ""))
     End Function
 
-    Protected Overrides Function Upravit(ByVal ID As Integer) As Boolean
-        Using f As New FrmUpravaZaznamu("Úhrada dokladu " & Grid.SelectedValue("Cislo_Dokladu"))
-            f.PridatDatum("Datum", "Datum úhrady", Hodnota("SELECT Datum FROM DOKLADY_Uhrady WHERE ID=@P0", ID))
-            f.PridatCislo("Castka", "Částka", Hodnota("SELECT Castka FROM DOKLADY_Uhrady WHERE ID=@P0", ID), 2)
-            If Not f.Potvrdit() Then Return False
-            Hodnota("UPDATE DOKLADY_Uhrady SET Datum=@P0, Castka=@P1 WHERE ID=@P2", f.Hodnota("Datum"), f.Hodnota("Castka"), ID)
-            Return True
-        End Using
+    Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
+        If ID = 0 Then
+            Prikaz("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka) VALUES (@P0, @P1, @P2)",
+                   IDDokladu(h("Cislo_Dokladu") & ""), h("Datum"), h("Castka"))
+        Else
+            Prikaz("UPDATE DOKLADY_Uhrady SET Datum=@P0, Castka=@P1 WHERE ID=@P2", h("Datum"), h("Castka"), ID)
+        End If
+        Return True
     End Function
 
     Protected Overrides Function Smazat(ByVal ID As Integer) As Boolean

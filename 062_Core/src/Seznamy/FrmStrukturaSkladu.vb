@@ -5,13 +5,13 @@
 ''' skupina nebo podskupina se založí. Smazat lze sortiment, který žádný název nepoužívá.
 ''' </summary>
 Public Class FrmStrukturaSkladu
-    Inherits SeznamTabulky
+    Inherits SeznamTabulkyForm
 
     Public Sub New()
         MyBase.New("Struktura skladu", "Skupiny, podskupiny a sortimenty")
-        Caption.AddSearchColumn("Skupina", "Skupina")
-        Caption.AddSearchColumn("Podskupina", "Podskupina")
-        Caption.AddSearchColumn("Sortiment", "Sortiment")
+        IxlezaCaption1.AddSearchColumn("Skupina", "Skupina")
+        IxlezaCaption1.AddSearchColumn("Podskupina", "Podskupina")
+        IxlezaCaption1.AddSearchColumn("Sortiment", "Sortiment")
     End Sub
 
     Protected Overrides Function Dotaz() As String
@@ -21,45 +21,43 @@ Public Class FrmStrukturaSkladu
                "LEFT JOIN SKLAD_CIS_ProduktoveSkupiny Skupiny ON Skupiny.ID=Podskupiny.ID_Parent"
     End Function
 
-    Private Shared Function Dialog(ByVal Nadpis As String, ByVal Skupina As String, ByVal Podskupina As String, ByVal Sortiment As String) As FrmUpravaZaznamu
-        Dim f As New FrmUpravaZaznamu(Nadpis)
-        f.PridatText("Skupina", "Skupina", Skupina, 100)
-        f.PridatText("Podskupina", "Podskupina", Podskupina, 100)
-        f.PridatText("Sortiment", "Sortiment", Sortiment, 100)
-        f.Kontrola = Function(d) If(CStr(d.Hodnota("Skupina")) = "" OrElse CStr(d.Hodnota("Podskupina")) = "" OrElse CStr(d.Hodnota("Sortiment")) = "", "Zadejte skupinu, podskupinu i sortiment.", "")
+    Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
+        Return New List(Of EditorZaznamu.Pole) From {
+            New EditorZaznamu.Pole("Skupina", "Skupina") With {.MaxDelka = 100},
+            New EditorZaznamu.Pole("Podskupina", "Podskupina") With {.MaxDelka = 100},
+            New EditorZaznamu.Pole("Sortiment", "Sortiment") With {.MaxDelka = 100}}
+    End Function
+
+    Protected Overrides Function Editor(ByVal ID As Integer) As EditorZaznamu
+        Dim f As EditorZaznamu = MyBase.Editor(ID)
+        f.Text = If(ID = 0, "Nový sortiment", "Sortiment")
+        f.Kontrola = Function(d) If(d.Hodnoty("Skupina") & "" = "" OrElse d.Hodnoty("Podskupina") & "" = "" OrElse d.Hodnoty("Sortiment") & "" = "", "Zadejte skupinu, podskupinu i sortiment.", "")
         Return f
     End Function
 
     ''' <summary>ID skupiny dané úrovně a rodiče s tímto názvem; chybějící se založí.</summary>
     Private Shared Function IDSkupiny(ByVal Nazev As String, ByVal Level As Integer, ByVal IDParent As Integer) As Integer
-        Dim ID As Object = Hodnota("SELECT min(ID) FROM SKLAD_CIS_ProduktoveSkupiny WHERE Nazev=@P0 AND ID_Level=@P1 AND ID_Parent=@P2", Nazev, Level, IDParent)
+        Dim ID As Object = Prikaz("SELECT min(ID) FROM SKLAD_CIS_ProduktoveSkupiny WHERE Nazev=@P0 AND ID_Level=@P1 AND ID_Parent=@P2", Nazev, Level, IDParent)
         If ID IsNot Nothing AndAlso Not IsDBNull(ID) Then Return CInt(ID)
-        Return CInt(Hodnota("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (Nazev, ID_Level, ID_Parent) VALUES (@P0, @P1, @P2); SELECT SCOPE_IDENTITY()", Nazev, Level, IDParent))
+        Return CInt(Prikaz("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (Nazev, ID_Level, ID_Parent) VALUES (@P0, @P1, @P2); SELECT SCOPE_IDENTITY()", Nazev, Level, IDParent))
     End Function
 
-    Private Shared Function IDPodskupiny(ByVal f As FrmUpravaZaznamu) As Integer
-        Return IDSkupiny(CStr(f.Hodnota("Podskupina")), 2, IDSkupiny(CStr(f.Hodnota("Skupina")), 1, -1))
+    Private Shared Function IDPodskupiny(ByVal h As Dictionary(Of String, Object)) As Integer
+        Return IDSkupiny(CStr(h("Podskupina")), 2, IDSkupiny(CStr(h("Skupina")), 1, -1))
     End Function
 
-    Protected Overrides Function Novy() As Boolean
-        Using f = Dialog("Nový sortiment", "", "", "")
-            If Not f.Potvrdit() Then Return False
-            Hodnota("INSERT INTO SKLAD_CIS_Sortimenty (Nazev, ID_Skupina) VALUES (@P0, @P1)", f.Hodnota("Sortiment"), IDPodskupiny(f))
-            Return True
-        End Using
-    End Function
-
-    Protected Overrides Function Upravit(ByVal ID As Integer) As Boolean
-        Using f = Dialog("Sortiment", Grid.SelectedValue("Skupina"), Grid.SelectedValue("Podskupina"), Grid.SelectedValue("Sortiment"))
-            If Not f.Potvrdit() Then Return False
-            Hodnota("UPDATE SKLAD_CIS_Sortimenty SET Nazev=@P0, ID_Skupina=@P1 WHERE ID=@P2", f.Hodnota("Sortiment"), IDPodskupiny(f), ID)
-            Return True
-        End Using
+    Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
+        If ID = 0 Then
+            Prikaz("INSERT INTO SKLAD_CIS_Sortimenty (Nazev, ID_Skupina) VALUES (@P0, @P1)", h("Sortiment"), IDPodskupiny(h))
+        Else
+            Prikaz("UPDATE SKLAD_CIS_Sortimenty SET Nazev=@P0, ID_Skupina=@P1 WHERE ID=@P2", h("Sortiment"), IDPodskupiny(h), ID)
+        End If
+        Return True
     End Function
 
     ''' <summary>Sortiment, pod kterým jsou názvy produktů, zůstane.</summary>
     Protected Overrides Function Smazat(ByVal ID As Integer) As Boolean
-        If CInt(Hodnota("SELECT count(*) FROM SKLAD_CIS_Nazvy WHERE ID_Sortiment=@P0", ID)) > 0 Then
+        If CInt(Prikaz("SELECT count(*) FROM SKLAD_CIS_Nazvy WHERE ID_Sortiment=@P0", ID)) > 0 Then
             Ixleza.Controls.UI.MsgboxTranslated("Sortiment obsahuje názvy produktů, nelze jej smazat.", MsgBoxStyle.Exclamation, Nothing, "")
             Return False
         End If

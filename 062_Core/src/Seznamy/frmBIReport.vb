@@ -3,16 +3,15 @@
 ''' obratem, marží a službami a jejich součty. Hledání podle střediska a roku; jen ke čtení.
 ''' </summary>
 Public Class frmBIReport
-    Inherits SeznamTabulky
+    Inherits SeznamTabulkyForm
 
     Public Sub New()
         MyBase.New("BI report", "Měsíční plány středisek")
-        JenProCteni()
-        Caption.AddSearchColumn("Středisko", "Stredisko")
-        Caption.AddSearchColumn("Rok", "Rok")
-        Grid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "PlanValue", IxleZaGrid.SummaryField.SummaryFormat.Currency)
-        Grid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "PlanProfit", IxleZaGrid.SummaryField.SummaryFormat.Currency)
-        Grid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "PlanServices", IxleZaGrid.SummaryField.SummaryFormat.Currency)
+        IxlezaCaption1.AddSearchColumn("Středisko", "Stredisko")
+        IxlezaCaption1.AddSearchColumn("Rok", "Rok")
+        Grd.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "PlanValue", IxleZaGrid.SummaryField.SummaryFormat.Currency)
+        Grd.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "PlanProfit", IxleZaGrid.SummaryField.SummaryFormat.Currency)
+        Grd.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "PlanServices", IxleZaGrid.SummaryField.SummaryFormat.Currency)
     End Sub
 
     Protected Overrides Function Dotaz() As String

@@ -4,18 +4,16 @@
 ''' zahájení; Upravit ukáže výsledek vybraného importu.
 ''' </summary>
 Public Class frmPrehledImportu
-    Inherits SeznamTabulky
+    Inherits SeznamTabulkyForm
 
     Public Sub New()
         MyBase.New("Přehled importů", "Provedené importy a jejich výsledky")
-        BtnNovy.Visible = False
-        BtnSmazat.Visible = False
         BtnUpravit.Text = "Výsledek"
-        Caption.AddSearchColumn("Import", "Nazev")
-        Caption.AddSearchColumn("Soubor", "Soubor")
-        Caption.AddSearchColumn("Výsledek", "Vysledek")
-        Caption.AddDateColumn("Zahájení", "DatumZahajeni")
-        Caption.ViewDate = True
+        IxlezaCaption1.AddSearchColumn("Import", "Nazev")
+        IxlezaCaption1.AddSearchColumn("Soubor", "Soubor")
+        IxlezaCaption1.AddSearchColumn("Výsledek", "Vysledek")
+        IxlezaCaption1.AddDateColumn("Zahájení", "DatumZahajeni")
+        IxlezaCaption1.ViewDate = True
     End Sub
 
     Protected Overrides Function Dotaz() As String
@@ -24,12 +22,16 @@ Public Class frmPrehledImportu
                "FROM IMPORT_Sessions LEFT JOIN v_UZIVATELE_Jmeno ON v_UZIVATELE_Jmeno.ID=IMPORT_Sessions.ID_Uzivatel"
     End Function
 
-    Protected Overrides Function Upravit(ByVal ID As Integer) As Boolean
-        Using f As New FrmUpravaZaznamu(Grid.SelectedValue("Nazev"))
-            f.PridatText("Vysledek", "Výsledek", Hodnota("SELECT Vysledek FROM IMPORT_Sessions WHERE ID=@P0", ID))
-            f.Potvrdit()
-        End Using
-        Return False
+    Protected Overrides ReadOnly Property LzeUpravit As Boolean
+        Get
+            Return True
+        End Get
+    End Property
+
+    ''' <summary>Výsledek vybraného importu, jen k zobrazení (nic se neukládá).</summary>
+    Protected Overrides Function Editor(ByVal ID As Integer) As EditorZaznamu
+        Return New EditorZaznamu(Grd.SelectedValue("Nazev") & "", New List(Of EditorZaznamu.Pole) From {New EditorZaznamu.Pole("Vysledek", "Výsledek")},
+                                 New Dictionary(Of String, Object) From {{"Vysledek", Prikaz("SELECT Vysledek FROM IMPORT_Sessions WHERE ID=@P0", ID)}})
     End Function
 
 End Class
