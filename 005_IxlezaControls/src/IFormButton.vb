@@ -101,6 +101,8 @@ Public Class IFormButton
         Office2007 = Blue
         Office12 = Blue
         VS2010 = SeaGrass
+        Default1 = Silver
+        Enhanced = Blue
     End Enum
 
     Public Enum ButtonState

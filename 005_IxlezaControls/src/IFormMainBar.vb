@@ -882,6 +882,7 @@ Public Class IFormMainBar
         ThisWeek = LastWeek
         StartMonth = CurrentMonth
         CurrentYear = ThisYear
+        Monthly = CurrentMonth
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

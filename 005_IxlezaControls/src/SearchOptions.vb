@@ -34,4 +34,5 @@ Public Enum SearchOptions
     InHeader = StartWith
     DateRange = StartWith
     OptionsToolsFilter = StartWith
+    All = Contains
 End Enum

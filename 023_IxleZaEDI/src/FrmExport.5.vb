@@ -274,7 +274,7 @@ Partial Public Class FrmExport
                     'žádná kontrola
                 Case Else
                     If Trim(txtFile.Text).Length = 0 Then
-                        Ixleza.Controls.MsgboxTranslated(Translator.Key(K.NovySablonSelectFile), MsgBoxStyle.Information)
+                        Ixleza.Controls.UI.MsgboxTranslated(Translator.Key(K.NovySablonSelectFile), MsgBoxStyle.Information)
                         Return False
                     End If
             End Select

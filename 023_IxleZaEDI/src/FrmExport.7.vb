@@ -18,9 +18,7 @@ Partial Public Class FrmExport
         PRICEL
     End Enum
 
-    Private Delegate Sub InfoAfterProcessEventHandler()
-    Public Delegate Sub SetProgress_CallBack(ByVal TotalSteps As Integer, ByVal TotalStepsIndex As Integer, ByVal TotalStepsText As String, ByVal StepMax As Integer, ByVal StepValue As Integer, ByVal StepText As String)
-    Public Delegate Sub WorkCompleted_CallBack()
+    Public Delegate Sub InfoAfterProcessEventHandler()
 
     ''' <summary>
     ''' Reports the last export run for the active tab; does nothing when no export types are

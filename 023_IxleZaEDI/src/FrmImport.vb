@@ -421,7 +421,7 @@ Public Class FrmImport
                     importCls.ReversedImport = False
                     importCls.CentreID = -1
                     importCls.DefaultMena = "CZK"
-                    importCls.TypDokladu = Doklady.Vydane.Enums.Typy.FVZ
+                    importCls.TypDokladu = Core.NETCore.Doklady.Vydane.Enums.Typy.FVZ
                 ' This differs from MoneyS4 only in ReversedImport = True and CentreID = 4.
                 Case EDI.Import.ImportType.MoneyS4_TENA
                     importCls.FieldDefinition.ClearAll()
@@ -436,7 +436,7 @@ Public Class FrmImport
                     importCls.ReversedImport = True
                     importCls.CentreID = 4
                     importCls.DefaultMena = "CZK"
-                    importCls.TypDokladu = Doklady.Vydane.Enums.Typy.FVZ
+                    importCls.TypDokladu = Core.NETCore.Doklady.Vydane.Enums.Typy.FVZ
                 Case EDI.Import.ImportType.PetrsoftUhrady
                     importCls.FieldDefinition.ClearAll()
                     importCls.FieldDefinition.Add("VARNUM", "Variabilní", EDI.Import.Common.ImportDoklady.FIELD_TYPES.F_TEXT)
@@ -452,7 +452,7 @@ Public Class FrmImport
                     importCls.ReversedImport = False
                     importCls.CentreID = -1
                     importCls.DefaultMena = "CZK"
-                    importCls.TypDokladu = Doklady.Vydane.Enums.Typy.FVZ
+                    importCls.TypDokladu = Core.NETCore.Doklady.Vydane.Enums.Typy.FVZ
                 ' The CZ and SK Pohoda cases differ only in the currency column header and
                 ' DefaultMena (CZK vs EUR). Within each case, the received type gets FVP and the
                 ' issued type gets FVZ.
@@ -473,9 +473,9 @@ Public Class FrmImport
                     importCls.DefaultMena = "CZK"
 
                     If CInt(cboImportType.SelectedItem.DataValue) = EDI.Import.ImportType.PohodaUhradyPrijate Then
-                        importCls.TypDokladu = Doklady.Vydane.Enums.Typy.FVP
+                        importCls.TypDokladu = Core.NETCore.Doklady.Vydane.Enums.Typy.FVP
                     Else
-                        importCls.TypDokladu = Doklady.Vydane.Enums.Typy.FVZ
+                        importCls.TypDokladu = Core.NETCore.Doklady.Vydane.Enums.Typy.FVZ
                     End If
                 Case EDI.Import.ImportType.PohodaUhradyPrijateSK, EDI.Import.ImportType.PohodaUhradyVydaneSK
                     importCls.FieldDefinition.ClearAll()
@@ -493,9 +493,9 @@ Public Class FrmImport
                     importCls.DefaultMena = "EUR"
 
                     If CInt(cboImportType.SelectedItem.DataValue) = EDI.Import.ImportType.PohodaUhradyPrijateSK Then
-                        importCls.TypDokladu = Doklady.Vydane.Enums.Typy.FVP
+                        importCls.TypDokladu = Core.NETCore.Doklady.Vydane.Enums.Typy.FVP
                     Else
-                        importCls.TypDokladu = Doklady.Vydane.Enums.Typy.FVZ
+                        importCls.TypDokladu = Core.NETCore.Doklady.Vydane.Enums.Typy.FVZ
                     End If
             End Select
         Catch ex As Exception

@@ -26,7 +26,7 @@ Public Class MKSoftConfiguration
         Get
             Dim cmd As New SqlClient.SqlCommand
             Try
-                cmd.Connection = Ixleza.Core.NETCore.Database.Connection
+                cmd.Connection = Core.NETCore.Database.Connection
                 cmd.CommandText = "SELECT XML_Configuration from EDI_SETTINGS_MKSOFT with (nolock) where SET_ID=999 and IDStredisko = " & IDStrediska
                 ' A missing row gives Nothing, and concatenating "" turns it into an empty string,
                 ' which LoadFromXML skips without parsing.
@@ -35,22 +35,22 @@ Public Class MKSoftConfiguration
                 ' On any read error the property returns "", so callers see the same result as for
                 ' a missing row.
                 XML_Configuration = ""
-                Ixleza.Core.NETCore.Database.Close(cmd)
+                Core.NETCore.Database.Close(cmd)
             Finally
-                Ixleza.Core.NETCore.Database.Close(cmd)
+                Core.NETCore.Database.Close(cmd)
             End Try
 
         End Get
         Set(ByVal value As String)
             ' Creates the row first, with SET_VALUE '-1', when it does not exist yet. The UPDATE
             ' below then always has a row to write to, and saving a new branch still works.
-            Dim cmd As New SqlClient.SqlCommand("IF NOT EXISTS(SELECT * FROM " & "EDI_SETTINGS_MKSOFT WHERE " & " SET_ID=" & 999 & " and IDStredisko = " & IDStrediska & " ) BEGIN INSERT INTO " & "EDI_SETTINGS_MKSOFT" & " (" & "SET_ID" & "," & "SET_VALUE" & ",IDStredisko) " & " SELECT " & 999 & ",'" & Ixleza.Core.NETCore.Database.CorrectSQLString("-1", 50) & "'" & "," & IDStrediska & " END ", Ixleza.Core.NETCore.Database.Connection)
+            Dim cmd As New SqlClient.SqlCommand("IF NOT EXISTS(SELECT * FROM " & "EDI_SETTINGS_MKSOFT WHERE " & " SET_ID=" & 999 & " and IDStredisko = " & IDStrediska & " ) BEGIN INSERT INTO " & "EDI_SETTINGS_MKSOFT" & " (" & "SET_ID" & "," & "SET_VALUE" & ",IDStredisko) " & " SELECT " & 999 & ",'" & Core.NETCore.Database.CorrectSQLString("-1", 50) & "'" & "," & IDStrediska & " END ", Core.NETCore.Database.Connection)
             cmd.ExecuteNonQuery()
-            Ixleza.Core.NETCore.Database.Close(cmd)
-            Dim cmd2 As New SqlClient.SqlCommand("UPDATE EDI_SETTINGS_MKSOFT SET XML_Configuration=@XML_Configuration where SET_ID=999 and IDStredisko = " & IDStrediska, Ixleza.Core.NETCore.Database.Connection)
+            Core.NETCore.Database.Close(cmd)
+            Dim cmd2 As New SqlClient.SqlCommand("UPDATE EDI_SETTINGS_MKSOFT SET XML_Configuration=@XML_Configuration where SET_ID=999 and IDStredisko = " & IDStrediska, Core.NETCore.Database.Connection)
             cmd2.Parameters.AddWithValue("@XML_Configuration", value & "")
             cmd2.ExecuteNonQuery()
-            Ixleza.Core.NETCore.Database.Close(cmd2)
+            Core.NETCore.Database.Close(cmd2)
         End Set
     End Property
 
@@ -58,7 +58,7 @@ Public Class MKSoftConfiguration
         Get
             Dim MKSoftConfig As New MKSoftConfiguration
             ' Always uses the current session branch, not a branch chosen in the dialog.
-            IDStrediska = CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko
+            IDStrediska = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko
             MKSoftConfig.ActiveConfig.LoadFromXML(MKSoftConfig.XML_Configuration(IDStrediska))
             Return MKSoftConfig.iActiveConfig.DefaultFolder
         End Get
@@ -191,7 +191,7 @@ Public Class Configuration
 
             End If
         Catch ex As System.Exception
-            NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod())
         End Try
 
     End Function

@@ -1179,4 +1179,14 @@ Public Class Translator
             End If
         Next
     End Sub
+
+    ''' <summary>Text for a named key (K); each key stands for one numeric id of LocalizedString.</summary>
+    Public Shared Function Key(ByVal Klic As K) As String
+        Return LocalizedString(Klic)
+    End Function
 End Class
+
+''' <summary>Named text ids of Translator.</summary>
+Public Enum K
+    NovySablonSelectFile = 23
+End Enum

@@ -10,8 +10,8 @@ Public Class setMKSoftVydane
         config = New MKSoftConfiguration
         ' The dialog opens on the branch of the current session. The combo then lets the user
         ' switch to another branch.
-        IDStrediska = Ixleza.Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko
-        Ixleza.Core.NETCore.Strediska.UI.FillListOfStrediska(Me.CboStredisko, IDStrediska, True, "<všechny střediska>")
+        IDStrediska = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko
+        Core.NETCore.Strediska.UI.FillListOfStrediska(Me.CboStredisko, IDStrediska, True, "<všechny střediska>")
         config.ActiveConfig.LoadFromXML(config.XML_Configuration(IDStrediska))
         Nacist()
 

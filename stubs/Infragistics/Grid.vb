@@ -514,6 +514,9 @@ Namespace Infragistics.Win.UltraWinGrid
 
     Public Class ColumnHeader
         Public Property Tag As Object
+        Public Property Selected As Boolean
+        Public Property CheckBoxVisibility As HeaderCheckBoxVisibility
+        Public Property CheckBoxSynchronization As HeaderCheckBoxSynchronization
         Friend Column_ As UltraGridColumn
         Private _caption As String
         Public Property Caption As String
@@ -1079,6 +1082,9 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Class RowsCollection
         Implements IEnumerable(Of UltraGridRow)
         Private ReadOnly _grid As UltraGrid
+        ''' <summary>The rows belong to the grid's data source; nothing is held here to release.</summary>
+        Public Sub Dispose()
+        End Sub
         Friend Sub New(grid As UltraGrid)
             _grid = grid
         End Sub

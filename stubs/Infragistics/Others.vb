@@ -160,6 +160,20 @@ Namespace Infragistics.Win.UltraWinTree
     ''' <summary>A node: a TreeNode whose Name is its key.</summary>
     Public Class UltraTreeNode
         Inherits TreeNode
+        ''' <summary>Collapses the node and every node below it.</summary>
+        Public Sub CollapseAll()
+            Collapse(False)
+        End Sub
+        ''' <summary>The top node of the branch holding this node.</summary>
+        Public ReadOnly Property RootNode As UltraTreeNode
+            Get
+                Dim n As UltraTreeNode = Me
+                While n.Parent IsNot Nothing
+                    n = n.Parent
+                End While
+                Return n
+            End Get
+        End Property
         Public Sub New()
             Nodes = New TreeNodesCollection(MyBase.Nodes)
         End Sub
@@ -375,6 +389,7 @@ Namespace Infragistics.Win.UltraWinTree
         End Function
     End Class
     Public Class UltraTreeColumnSet
+        Public Property CellWrapText As DefaultableBoolean
         Public Property Key As String = ""
         Public ReadOnly Property Columns As New TreeColumnsCollection
     End Class

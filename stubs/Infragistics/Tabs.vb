@@ -107,6 +107,8 @@ Namespace Infragistics.Win.UltraWinTabControl
     End Class
 
     Public Class UltraTab
+        ''' <summary>Set by designers after ApplyResources; appearance resources are applied as they are set.</summary>
+        Public Property ForceApplyResources As String
         Public Sub New()
         End Sub
         Public Sub New(key As String)

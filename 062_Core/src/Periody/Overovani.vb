@@ -46,5 +46,16 @@ Public Class Overovani
         End Get
     End Property
 
+
+    ''' <summary>Uzamkne doklad po exportu do účetnictví (DOKLADY.Uzamceno), dál se nemění.</summary>
+    Public Shared Sub Lock(ByVal IDDoklad As Integer)
+        Dim cmd As New SqlCommand("UPDATE DOKLADY SET Uzamceno=1 WHERE ID=@ID", Core.NETCore.Database.Connection)
+        Try
+            cmd.Parameters.AddWithValue("@ID", IDDoklad)
+            cmd.ExecuteNonQuery()
+        Finally
+            Core.NETCore.Database.Close(cmd)
+        End Try
+    End Sub
 End Class
 End Namespace

@@ -16,7 +16,7 @@ Public Class UtilsNumeric
     ''' (n desetinnych mist), hodnota 1 az 9 zpusob. Zadny rad znamena setiny, zadny zpusob
     ''' matematicky; None v obou necha cislo, jak je.
     ''' </summary>
-    Public Shared Function Round(ByVal Cislo As Double, ByVal Style As RoundStyle, ByVal Type As RoundType) As RoundResult
+    Public Shared Function Round(ByVal Cislo As Double, Optional ByVal Style As RoundStyle = RoundStyle.Cislo, Optional ByVal Type As RoundType = RoundType._2des) As RoundResult
         Dim Result As RoundResult
         Result.Cislo_Zaokrouhlene = Cislo
         Dim a As Integer = CInt(Style), b As Integer = CInt(Type)

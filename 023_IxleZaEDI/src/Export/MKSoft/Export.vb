@@ -296,7 +296,7 @@ Namespace Export.MKSoft
                 Dim XMLdoc As New XmlDocument
                 ' The header uses the seat address for the current session, whatever IDStredisko
                 ' was requested.
-                Dim Adresa As Core.Setting.Structures.Adresa = Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaSidla(CurrentConnection.mdCurrent.GetCurrentSessionInfo)
+                Dim Adresa As Core.Shared.Setting.Structures.Adresa = Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaSidla(CurrentConnection.mdCurrent.GetCurrentSessionInfo)
 
                 ' XmlDocument.Save writes the file in the encoding named by this declaration, so
                 ' the output is Windows-1250.
@@ -857,7 +857,7 @@ Namespace Export.MKSoft
                 NETCore.Database.Close(SqlDataReader, sqlCommand)
 
                 Dim XMLdoc As New XmlDocument
-                Dim Adresa As Core.Setting.Structures.Adresa = Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaSidla(CurrentConnection.mdCurrent.GetCurrentSessionInfo)
+                Dim Adresa As Core.Shared.Setting.Structures.Adresa = Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaSidla(CurrentConnection.mdCurrent.GetCurrentSessionInfo)
 
                 Dim XMLDeclaration As XmlDeclaration = XMLdoc.CreateXmlDeclaration("1.0", "WINDOWS-1250", Nothing)
                 XMLdoc.AppendChild(XMLDeclaration)

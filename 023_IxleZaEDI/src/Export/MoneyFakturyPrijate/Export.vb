@@ -40,7 +40,7 @@ Namespace Export.MoneyFakturyPrijate
         ''' configured XSLT, and write the file. Returns success with an empty message, or failure
         ''' with the exception text.
         ''' </summary>
-        Public Function ExportToXML(ByVal IDStredisko As Integer, ByVal File As String, ByVal DruhDokladu As Doklady.Prijate.Enums.Druhy, ByVal IsZahranicni As Boolean, Optional ByVal DatumOd As Date = Nothing, Optional ByVal DatumDo As Date = Nothing, Optional ByVal DokladOd As String = "", Optional ByVal DokladDo As String = "") As IxleZa.EDI.Export.Export.ExportResponse
+        Public Function ExportToXML(ByVal IDStredisko As Integer, ByVal File As String, ByVal DruhDokladu As NETCore.Doklady.Prijate.Enums.Druhy, ByVal IsZahranicni As Boolean, Optional ByVal DatumOd As Date = Nothing, Optional ByVal DatumDo As Date = Nothing, Optional ByVal DokladOd As String = "", Optional ByVal DokladDo As String = "") As IxleZa.EDI.Export.Export.ExportResponse
 
 
             ' This first progress event is raised before the Try, so an exception from a handler

@@ -26,7 +26,7 @@ Public Class Faktury
     ''' Because this is the default property, faktury("X") returns whether the number exists, not
     ''' the invoice. Use Item to get the invoice.
     ''' </summary>
-    Default Public ReadOnly Property Contains(ByVal key As String) As Boolean
+    Public ReadOnly Property Contains(ByVal key As String) As Boolean
         Get
             Return icol.Contains(key)
         End Get
@@ -35,13 +35,13 @@ Public Class Faktury
     ''' <summary>
     ''' The index is 1-based, as in Collection.
     ''' </summary>
-    Public ReadOnly Property Item(ByVal index As Integer) As Faktura
+    Default Public ReadOnly Property Item(ByVal index As Integer) As Faktura
         Get
             Return icol.Item(index)
         End Get
     End Property
 
-    Public ReadOnly Property Item(ByVal key As String) As Faktura
+    Default Public ReadOnly Property Item(ByVal key As String) As Faktura
         Get
             Return icol.Item(key)
         End Get

@@ -481,7 +481,7 @@ Namespace Export.MoneyParagonyVydane
         ''' <summary>
         ''' Vraci paragon se zadaným indexem
         ''' </summary>
-        Public ReadOnly Property Item(ByVal index As Integer) As Paragon
+        Default Public ReadOnly Property Item(ByVal index As Integer) As Paragon
             Get
                 ' The Collection is 1-based. Valid indexes run from 1 to Count, and 0 or anything
                 ' above Count throws.
@@ -502,7 +502,7 @@ Namespace Export.MoneyParagonyVydane
         ''' <summary>
         ''' Vraci paragon se zadaným klicem
         ''' </summary>
-        Public ReadOnly Property Item(ByVal key As String) As Paragon
+        Default Public ReadOnly Property Item(ByVal key As String) As Paragon
             Get
                 ' A key that is not present throws rather than returning Nothing. Call Contains
                 ' first when the receipt may be missing.

@@ -26,7 +26,7 @@ Public Class FormatDefinition
         ''' The index is 1-based, because the backing Collection is; valid values run from 1 to
         ''' Count.
         ''' </summary>
-        Public ReadOnly Property Item(ByVal index As Integer) As Faktura
+        Default Public ReadOnly Property Item(ByVal index As Integer) As Faktura
             Get
                 Return CType(icol.Item(index), Faktura)
             End Get
@@ -34,7 +34,7 @@ Public Class FormatDefinition
         ''' <summary>
         ''' Throws if no invoice has this key. Check Contains first when the key may be absent.
         ''' </summary>
-        Public ReadOnly Property Item(ByVal key As String) As Faktura
+        Default Public ReadOnly Property Item(ByVal key As String) As Faktura
             Get
                 Return CType(icol.Item(key), Faktura)
             End Get
@@ -43,7 +43,7 @@ Public Class FormatDefinition
         ''' Because this is the default property, indexing the collection with a string, as in
         ''' list("42"), yields a Boolean and not a Faktura. Use Item(key) to fetch the invoice.
         ''' </summary>
-        Default Public ReadOnly Property Contains(ByVal key As String) As Boolean
+        Public ReadOnly Property Contains(ByVal key As String) As Boolean
             Get
                 Return icol.Contains(key)
             End Get

@@ -119,8 +119,8 @@ Public Class Export
 
             ' Both settings are looked up for this export type only, and every amount and the
             ' exchange rate below are rounded with them.
-            Dim PermittedRoundStyle As Utils.Enums.RoundStyle = Settings.Export.Pohoda.Shared.StylZaokrouhleni(Settings.Export.ExportType.PohodaVydaneParagonyXML)
-            Dim PermittedRoundType As Utils.Enums.RoundType = Settings.Export.Pohoda.Shared.TypZaokrouhleni(Settings.Export.ExportType.PohodaVydaneParagonyXML)
+            Dim PermittedRoundStyle As Utils.Enums.RoundStyle = Settings.Export.Pohoda.Shared.StylZaokrouhleni(EDI.Export.ExportType.PohodaVydaneParagonyXML)
+            Dim PermittedRoundType As Utils.Enums.RoundType = Settings.Export.Pohoda.Shared.TypZaokrouhleni(EDI.Export.ExportType.PohodaVydaneParagonyXML)
 
             Dim Paragony As Paragony = New Paragony
             Dim Cmd As New System.Data.SqlClient.SqlCommand(sSQL, NETCore.Database.Connection)

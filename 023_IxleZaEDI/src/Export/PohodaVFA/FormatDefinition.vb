@@ -441,7 +441,7 @@ Public Class FormatDefinition
             iVariabilniSymbol = _VariabilniSymbol
             ' Only the invoice number goes through GetAlfanumericChars. The variable and constant
             ' symbols are stored exactly as passed.
-            iCisloFa = GetAlfanumericChars(_CisloFA)
+            iCisloFa = MKSoft.Export.GetAlfanumericChars(_CisloFA)
             iTypFaktury = _TypFA
             iTypText = _TypText
             iZmenaID = 1

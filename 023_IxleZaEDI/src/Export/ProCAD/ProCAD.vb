@@ -25,7 +25,7 @@ Namespace Export.ProCAD
             ' gets no error, and FilePath may be missing or still hold an earlier export.
             Try
 
-                UI.TaskShow(Nothing, "EDI - Export dat (Vydané doklady) ", "Export dat", "Probíhá export dat do formátu PROCAD XML")
+                UserInterface.UI.TaskShow(Nothing, "EDI - Export dat (Vydané doklady) ", "Export dat", "Probíhá export dat do formátu PROCAD XML")
 
                 Dim InvListFromDB As RALMETECInformation.InvoiceList = [Shared].Functions.GetInvoiceList(IDPartner, DateFrom, DateTo)
 
@@ -38,11 +38,11 @@ Namespace Export.ProCAD
                 InvListFromDB = Nothing
                 InvListToExport = Nothing
 
-                UI.TaskHide()
+                UserInterface.UI.TaskHide()
 
             Catch
 
-                UI.TaskHide()
+                UserInterface.UI.TaskHide()
 
             End Try
 
@@ -55,7 +55,7 @@ Namespace Export.ProCAD
 
             Try
 
-                UI.TaskShow(Nothing, "EDI - Export dat (Vydané doklady) ", "Export dat", "Probíhá export dat do formátu PROCAD XML")
+                UserInterface.UI.TaskShow(Nothing, "EDI - Export dat (Vydané doklady) ", "Export dat", "Probíhá export dat do formátu PROCAD XML")
 
                 Dim InvListFromDB As RALMETECInformation.InvoiceList = [Shared].Functions.GetInvoiceList(DokladIDs)
 
@@ -66,11 +66,11 @@ Namespace Export.ProCAD
                 InvListFromDB = Nothing
                 InvListToExport = Nothing
 
-                UI.TaskHide()
+                UserInterface.UI.TaskHide()
 
             Catch
 
-                UI.TaskHide()
+                UserInterface.UI.TaskHide()
 
             End Try
 
@@ -89,7 +89,7 @@ Namespace Export.ProCAD
 
             Try
 
-                UI.TaskShow(Nothing, "EDI - Export dat (Vydané doklady) ", "Export dat", "Probíhá export dat do formátu PROCAD XML")
+                UserInterface.UI.TaskShow(Nothing, "EDI - Export dat (Vydané doklady) ", "Export dat", "Probíhá export dat do formátu PROCAD XML")
 
                 Dim DLListFromDB As RALMETECInformation.DeliveryNoteList = [Shared].Functions.GetDeliveryNoteList(IDPartner, DateFrom, DateTo)
 
@@ -100,11 +100,11 @@ Namespace Export.ProCAD
                 DLListFromDB = Nothing
                 ListToExport = Nothing
 
-                UI.TaskHide()
+                UserInterface.UI.TaskHide()
 
             Catch
 
-                UI.TaskHide()
+                UserInterface.UI.TaskHide()
 
             End Try
 
@@ -114,7 +114,7 @@ Namespace Export.ProCAD
 
             Try
 
-                UI.TaskShow(Nothing, "EDI - Export dat (Vydané doklady) ", "Export dat", "Probíhá export dat do formátu PROCAD XML")
+                UserInterface.UI.TaskShow(Nothing, "EDI - Export dat (Vydané doklady) ", "Export dat", "Probíhá export dat do formátu PROCAD XML")
 
                 Dim DLListFromDB As RALMETECInformation.DeliveryNoteList = [Shared].Functions.GetDeliveryNoteList(DokladIDs)
 
@@ -125,11 +125,11 @@ Namespace Export.ProCAD
                 DLListFromDB = Nothing
                 ListToExport = Nothing
 
-                UI.TaskHide()
+                UserInterface.UI.TaskHide()
 
             Catch
 
-                UI.TaskHide()
+                UserInterface.UI.TaskHide()
 
             End Try
 

@@ -26,7 +26,7 @@ Public Class Export
     ''' <param name="DokladDo">cislo dokladu do ktereho se exportuje</param>
     ''' <returns>Vraci vysledek exportu</returns>
     ''' <remarks>Exportuje i firmy + adresy z tabulky kontaktu</remarks>
-    Public Function ExportToXML(ByVal IDStredisko As Integer, ByVal File As String, ByVal DruhDokladu As Doklady.Vydane.Enums.Druhy, Optional ByVal DatumOd As Date = Nothing, Optional ByVal DatumDo As Date = Nothing, Optional ByVal DokladOd As String = "", Optional ByVal DokladDo As String = "") As IxleZa.EDI.Export.Export.ExportResponse
+    Public Function ExportToXML(ByVal IDStredisko As Integer, ByVal File As String, ByVal DruhDokladu As NETCore.Doklady.Vydane.Enums.Druhy, Optional ByVal DatumOd As Date = Nothing, Optional ByVal DatumDo As Date = Nothing, Optional ByVal DokladOd As String = "", Optional ByVal DokladDo As String = "") As IxleZa.EDI.Export.Export.ExportResponse
 
         Dim RaiseError As Boolean = False
 
@@ -712,7 +712,7 @@ Public Class Export
 
             ' This constructor overwrites an existing file and writes UTF-8 without a byte order
             ' mark, so Polish and Czech characters such as "ó" are stored as UTF-8.
-            Dim SW As New IO.StreamWriter(File)
+            Dim SW As New System.IO.StreamWriter(File)
 
             SW.Write(Retezec.ToString)
 

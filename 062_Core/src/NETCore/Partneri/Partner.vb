@@ -86,5 +86,44 @@ Public Class Partner
         End Get
     End Property
 
+    Private Shared Function Sloupec(ByVal ID As Integer, ByVal Sql As String) As Object
+        Dim cm As New SqlCommand(Sql, Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Má partner vlastní předkontaci pro export do účetnictví (SYSTEM_Kontakty.Predkontace)?</summary>
+    Public Shared Function PredkontaceUse(ByVal ID As Integer) As Boolean
+        Return PredkontaceByPartner(ID).Length > 0
+    End Function
+
+    Public Shared Function PredkontaceByPartner(ByVal ID As Integer) As String
+        Return Trim(Sloupec(ID, "SELECT Predkontace FROM SYSTEM_Kontakty WHERE ID=@ID") & "")
+    End Function
+
+    ''' <summary>Má partner své číslo v cizím (účetním) systému (SYSTEM_Kontakty.ExtID)?</summary>
+    Public Shared Function ExtIDUse(ByVal ID As Integer) As Boolean
+        Return ExtID(ID).Length > 0
+    End Function
+
+    Public Shared Function ExtID(ByVal ID As Integer) As String
+        Return Trim(Sloupec(ID, "SELECT ExtID FROM SYSTEM_Kontakty WHERE ID=@ID") & "")
+    End Function
+
+    ''' <summary>Splatnost faktur partnera ve dnech (SYSTEM_Kontakty.Splatnost, jinak 14).</summary>
+    Public Shared Function Maturity(ByVal ID As Integer) As Integer
+        Dim v As Object = Sloupec(ID, "SELECT Splatnost FROM SYSTEM_Kontakty WHERE ID=@ID")
+        Return If(v Is Nothing OrElse IsDBNull(v), 14, CInt(v))
+    End Function
+
+    ''' <summary>Bankovní účet partnera v dané měně.</summary>
+    Public Shared Function BankovniUcet(ByVal ID As Integer, ByVal IDMena As Integer) As Core.Shared.Setting.Structures.NastaveniBankovnihoUctu
+        Return Core.Shared.Setting.SettingForBankaPokladnaUhrady.BankovniUcet(ID, IDMena)
+    End Function
+
 End Class
 End Namespace

@@ -14,5 +14,16 @@ Public Class Vydejka
             Return iInterface
         End Get
     End Property
+
+    ''' <summary>Cizí měna výdejky (DOKLADY_Prijemky.ID_Mena_Cizi), 0 když žádná.</summary>
+    Public Shared Function IDMenaCizi(ByVal ID As Integer) As Integer
+        Dim cm As New SqlClient.SqlCommand("SELECT isnull(ID_Mena_Cizi, 0) FROM DOKLADY_Prijemky WHERE ID=@ID", Core.NETCore.Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return CInt(Val(cm.ExecuteScalar & ""))
+        Finally
+            Core.NETCore.Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -8,6 +8,13 @@ Namespace Settings.Export.Symfonia
     ''' </summary>
     Public Class [Shared]
 
+        ''' <summary>Skupina států kontaktu (a_Ciselnik_CIS_SkupinyStatu.ID): tuzemsko, EU, ostatní.</summary>
+        Public Enum Location
+            S = 1
+            WDT = 2
+            DEX = 3
+        End Enum
+
         ''' <summary>
         ''' Setting 3000. An empty string is returned when the stored value is NULL or blank.
         ''' </summary>

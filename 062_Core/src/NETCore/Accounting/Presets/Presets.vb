@@ -1,0 +1,35 @@
+Imports System.Data.SqlClient
+
+Namespace NETCore.Accounting
+
+    ''' <summary>Předkontace účtování položek dokladů (UCTO_Predkontace_Polozky: druh dokladu, typ položky, strana).</summary>
+    Public Class Presets
+
+        ''' <summary>Strana účtování vydaných faktur střediska (PROVOZOVNY_CIS_Strediska.UctoStrana, jinak 1).</summary>
+        Public Shared Function FakturyVydaneStrana(ByVal IDStredisko As Integer) As Integer
+            Dim cmd As New SqlCommand("SELECT isnull(UctoStrana, 1) FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Core.NETCore.Database.Connection)
+            Try
+                cmd.Parameters.AddWithValue("@ID", IDStredisko)
+                Dim v As Object = cmd.ExecuteScalar
+                Return If(v Is Nothing OrElse IsDBNull(v), 1, CInt(v))
+            Finally
+                Core.NETCore.Database.Close(cmd)
+            End Try
+        End Function
+
+        ''' <summary>Předkontace prodeje položky daného typu na dokladu daného druhu; "" když žádná není.</summary>
+        Public Shared Function Polozka_Prodej(ByVal Druh As Core.NETCore.Doklady.Vydane.Enums.Druhy, ByVal TypPolozky As Core.NETCore.Doklady.Vydane.Enums.TypPolozky, ByVal Strana As Integer) As String
+            Dim cmd As New SqlCommand("SELECT TOP 1 Predkontace FROM UCTO_Predkontace_Polozky WHERE ID_Druh=@Druh AND ID_TypPolozky=@Typ AND Strana=@Strana", Core.NETCore.Database.Connection)
+            Try
+                cmd.Parameters.AddWithValue("@Druh", CInt(Druh))
+                cmd.Parameters.AddWithValue("@Typ", CInt(TypPolozky))
+                cmd.Parameters.AddWithValue("@Strana", Strana)
+                Return Trim(cmd.ExecuteScalar & "")
+            Finally
+                Core.NETCore.Database.Close(cmd)
+            End Try
+        End Function
+
+    End Class
+
+End Namespace

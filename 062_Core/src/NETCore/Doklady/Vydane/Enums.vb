@@ -1,0 +1,44 @@
+Namespace NETCore.Doklady.Vydane.Enums
+
+    ''' <summary>Druhy dokladů (DOKLADY.ID_DruhDokladu); názvy, jimiž je volající části uvádějí, čísla jako Core.Shared Doklady.Enums.Druhy.</summary>
+    Public Enum Druhy
+        Nedefinovan = -1
+        Faktura = 1
+        Faktury = 1
+        FAV = 1
+        FS = 1
+        FV = 1
+        FakturaVystavena = 1
+        Faktura_vydana = 1
+        Faktura_prijata = 1
+        Paragon = 6
+        Vydany_paragon = 6
+        DOB = 8
+        DobropisFA = 8
+        DobropisOdberatel = 8
+        DobropisVydanyDobropis = 8
+        Dobropis_fa_vydana = 8
+        FakturaKreditni = 8
+        OpravnyDoklad = 8
+        Prijata_dobropisovaci_faktura = 8
+        DodaciList = 15
+        Dodaci_list = 15
+        DodaciListPrijaty = 15
+        EDI = 20
+        EDI2015GALLENEX = 21
+    End Enum
+
+    ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
+    Public Enum Typy
+        FVP = 1
+        FAV = 2
+        FVZ = 2
+        _VF_FA = 2
+    End Enum
+
+    ''' <summary>Typy položek dokladů (DOKLADY_Polozky.ID_Typ, DOKLADY_Polozky_Typy).</summary>
+    Public Enum TypPolozky
+        Zbozi = 1
+    End Enum
+
+End Namespace

@@ -1,0 +1,57 @@
+Imports System.ComponentModel
+
+Namespace NETCore.Partneri.Config.Export
+
+    ''' <summary>Nastavení exportu ceníku/skladu pro partnera.</summary>
+    Public Class ExportEDI
+        Inherits Core.NETCore.Common.Export.Config.ConfigurationEDI
+
+        <Category("Export"), DisplayName("Formát")>
+        Public Property ExportFormat As EXPORT_FORMAT
+            Get
+                Return CType(Val(GetItem("ExportFormat", "0")), EXPORT_FORMAT)
+            End Get
+            Set(value As EXPORT_FORMAT)
+                SetItem("ExportFormat", CInt(value))
+            End Set
+        End Property
+
+        <Category("Export"), DisplayName("Adresář exportu")>
+        Public Property ExportDir As String
+            Get
+                Return GetItem("ExportDir", System.IO.Path.GetTempPath)
+            End Get
+            Set(value As String)
+                SetItem("ExportDir", value)
+            End Set
+        End Property
+
+    End Class
+
+    ''' <summary>Nastavení exportu jednoho partnera (klíč = ID partnera).</summary>
+    Public Class ExportForPartner
+        Inherits ExportEDI
+
+        Private ReadOnly PartnerID As Integer
+
+        Public Sub New(ByVal PartnerID As Integer)
+            Me.PartnerID = PartnerID
+        End Sub
+
+        Protected Overrides ReadOnly Property Prefix As String
+            Get
+                Return "Partner" & PartnerID
+            End Get
+        End Property
+
+    End Class
+
+    Public Module ExportConfigs
+
+        Public Function ExportConfig(ByVal PartnerID As Integer) As ExportEDI
+            Return New ExportForPartner(PartnerID)
+        End Function
+
+    End Module
+
+End Namespace
