@@ -1,0 +1,112 @@
+-- 023 EDI (ImportFromOtherIS, ExportToOtherIS): payments imported against documents, documents and
+-- payments exported to other accounting systems, the EDI settings and the VAT rates they read.
+
+-- Documents: the columns the imports and exports read and write.
+ALTER TABLE DOKLADY ADD
+    VariabilniSymbol nvarchar(50) NULL,
+    ID_Stredisko int NULL,
+    Castka decimal(18,2) NULL,
+    Castka_Cizi decimal(18,2) NULL,
+    Castka_Zaklad decimal(18,2) NULL,
+    Castka_Zaokrouhleni decimal(18,2) NULL,
+    ID_Mena int NULL,
+    ID_Mena_Cizi int NULL,
+    Mena nvarchar(10) NULL,
+    Kurz float NULL,
+    Kurz2 float NULL,
+    Je_Storno int NULL,
+    Je_Zahranicni int NULL,
+    Datum_Splatnost datetime NULL,
+    Datum_ZdanPlneni datetime NULL,
+    ID_FormaUhrady int NULL,
+    Adresa_ODB_Nazev nvarchar(255) NULL,
+    Adresa_ODB_Ulice nvarchar(255) NULL,
+    Adresa_ODB_Mesto nvarchar(255) NULL,
+    Adresa_ODB_PSC nvarchar(20) NULL,
+    Adresa_ODB_Stat nvarchar(100) NULL,
+    Adresa_ODB_ICO nvarchar(20) NULL,
+    Adresa_ODB_DIC nvarchar(20) NULL,
+    Adresa_PRJ_Nazev nvarchar(255) NULL,
+    Adresa_PRJ_Ulice nvarchar(255) NULL,
+    Adresa_PRJ_Mesto nvarchar(255) NULL,
+    Adresa_PRJ_PSC nvarchar(20) NULL,
+    Uzamceno int NULL
+GO
+
+-- The amount of a payment as the imports compare it (ImportDoklady.CheckUhradaExist).
+ALTER TABLE DOKLADY_Uhrady ADD Castka_Uhrady decimal(18,2) NULL
+GO
+
+-- Paid amount of each document.
+CREATE VIEW std_Uhrady AS
+SELECT ID_Doklad, SUM(isnull(Castka, 0)) AS Castka FROM DOKLADY_Uhrady GROUP BY ID_Doklad
+GO
+
+ALTER TABLE DOKLADY_Polozky ADD Cena_MJ_Nakupni float NULL
+GO
+
+ALTER TABLE DOKLADY_Prijemky ADD ID_Mena_Cizi int NULL
+GO
+
+CREATE TABLE DOKLADY_CIS_FormyUhrady (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    FormaUhrady nvarchar(100) NULL
+)
+GO
+
+-- VAT of a document by rate.
+CREATE TABLE DOKLADY_DPH (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Doklad int NULL,
+    Sazba decimal(18,2) NULL,
+    Zaklad decimal(18,2) NULL,
+    Dan decimal(18,2) NULL,
+    SDani decimal(18,2) NULL
+)
+GO
+
+-- VAT rates (Core.NETCore.Accounting.VAT.UI): Typ 1 standard, 2 reduced, valid from PlatnostOd.
+CREATE TABLE GLOBAL_DPH_Sazby (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Typ int NULL,
+    Sazba decimal(18,2) NULL,
+    PlatnostOd datetime NULL
+)
+GO
+
+INSERT INTO GLOBAL_DPH_Sazby (Typ, Sazba, PlatnostOd) VALUES (1, 21, '20130101'), (2, 12, '20240101')
+GO
+
+-- Partner's own accounting preset, number in the other system and days to pay.
+ALTER TABLE SYSTEM_Kontakty ADD Predkontace nvarchar(50) NULL, ExtID nvarchar(50) NULL, Splatnost int NULL
+GO
+
+ALTER TABLE PROVOZOVNY_CIS_Strediska ADD UctoStrana int NULL
+GO
+
+-- Accounting presets of sold items (Core.NETCore.Accounting.Presets.Polozka_Prodej).
+CREATE TABLE UCTO_Predkontace_Polozky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Druh int NULL,
+    ID_TypPolozky int NULL,
+    Strana int NULL,
+    Predkontace nvarchar(50) NULL
+)
+GO
+
+-- Settings of the Pohoda, Money and Symfonia exports (SET_ID keyed) and of the MKSoft export per centre.
+CREATE TABLE EDI_SETTINGS_Pohoda (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    SET_ID int NULL,
+    SET_VALUE nvarchar(500) NULL,
+    Poznamka nvarchar(500) NULL
+)
+GO
+
+CREATE TABLE EDI_SETTINGS_MKSOFT (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    SET_ID int NULL,
+    SET_VALUE nvarchar(500) NULL,
+    IDStredisko int NULL
+)
+GO

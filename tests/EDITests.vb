@@ -1,0 +1,159 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinEditors
+
+''' <summary>
+''' Menu keys ImportFromOtherIS (IxleZa.EDI.FrmImport: payments from another system's file booked
+''' against the issued invoices they name) and ExportToOtherIS (IxleZa.EDI.FrmExport: the period's
+''' documents written to a file in another system's format), through 023's own code on the SQL
+''' Server stand-in.
+''' </summary>
+<Collection("Start")>
+Public Class EDITests
+    Implements IDisposable
+
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+    Private ReadOnly Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+    Private ReadOnly Files As New List(Of String)
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        ' A Czech user: the import's worker thread reads dates and amounts in the Czech culture.
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("cs-CZ")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE Cislo_Dokladu LIKE 'EDITEST%')")
+        Value("DELETE FROM DOKLADY WHERE Cislo_Dokladu LIKE 'EDITEST%'")
+        For Each f In Files
+            If File.Exists(f) Then File.Delete(f)
+        Next
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
+        Threading.Thread.CurrentThread.CurrentCulture = Culture
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = Nothing
+    End Sub
+
+#Region "Helpers"
+    ''' <summary>An issued invoice (type 2, kind 1) in CZK (a_Ciselnik 1).</summary>
+    Private Shared Function Invoice(Cislo As String, VS As String, Castka As Double, Datum As Date, Optional Storno As Integer = 0) As Integer
+        Return CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Cislo_Dokladu, VariabilniSymbol, Castka, ID_Mena, Datum, Datum_Splatnost, Datum_ZdanPlneni, Je_Storno) " &
+                          "VALUES (2, 1, '" & Cislo & "', '" & VS & "', " & Castka.ToString(Globalization.CultureInfo.InvariantCulture) & ", 1, '" & Datum.ToString("yyyyMMdd") & "', '" & Datum.ToString("yyyyMMdd") & "', '" & Datum.ToString("yyyyMMdd") & "', " & Storno & "); SELECT SCOPE_IDENTITY()"))
+    End Function
+
+    Private Function TempFile(Ext As String) As String
+        Dim f = Path.Combine(Path.GetTempPath, "editest_" & Guid.NewGuid.ToString("N") & Ext)
+        Files.Add(f)
+        Return f
+    End Function
+
+    ''' <summary>A Money S4 payments file: one invoice element per (symbol, total paid).</summary>
+    Private Function MoneyS4File(ParamArray Payments() As Tuple(Of String, String)) As String
+        Dim f = TempFile(".xml")
+        Dim x As New XElement("S5Data", New XElement("FakturaVydanaList",
+            Payments.Select(Function(p) New XElement("FakturaVydana",
+                New XElement("VariabilniSymbol", p.Item1), New XElement("Uhrady", p.Item2),
+                New XElement("Mena", New XElement("Kod", "CZK")), New XElement("DatumUhrady", "2026-12-15")))))
+        x.Save(f)
+        Return f
+    End Function
+
+    Private Shared Sub WaitFor(Done As Func(Of Boolean))
+        Dim Until = Now.AddSeconds(60)
+        While Not Done() AndAlso Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Runs the import of the file as the user does, closing the result window it shows at the end.</summary>
+    Private Shared Sub Import(FileName As String)
+        Dim Shown As Boolean = False
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      Dim Dlg = Application.OpenForms.OfType(Of IxleZa.EDI.FrmImportResult).LastOrDefault()
+                                      If Dlg Is Nothing OrElse Not Dlg.Visible Then Return
+                                      Shown = True
+                                      Dlg.Close()
+                                  End Sub
+            Tick.Start()
+            ' As MainForm's RunModuleInternal opens ImportFromOtherIS.
+            Using F As New IxleZa.EDI.FrmImport
+                F.Show()
+                Application.DoEvents()
+                Find(Of UltraComboEditor)(F, "cboTypDoc").Value = 1
+                Find(Of UltraComboEditor)(F, "cboImportType").Value = IxleZa.EDI.Import.ImportType.MoneyS4
+                Find(Of Ixleza.Controls.ITextEditor)(F, "txtFile").Text = FileName
+                Find(Of Ixleza.Controls.IStandardButton)(F, "BtnOK").PerformClick()
+                WaitFor(Function() Shown)
+            End Using
+        End Using
+        Assert.True(Shown, "the import's result window did not appear")
+    End Sub
+
+    Private Shared Function Paid(ID As Integer) As Double
+        Return CDbl(Value("SELECT isnull(sum(Castka), 0) FROM DOKLADY_Uhrady WHERE ID_Doklad=@ID", ID))
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub ImportFromOtherIS_APaymentIsBookedAgainstTheInvoiceOfItsSymbol()
+        Dim ID = Invoice("EDITEST1", "99000001", 1210, New Date(2026, 12, 1))
+        Import(MoneyS4File(Tuple.Create("99000001", "1210.00")))
+        Assert.Equal(1210.0, Paid(ID))
+        Assert.Equal(New Date(2026, 12, 15), CDate(Value("SELECT Datum FROM DOKLADY_Uhrady WHERE ID_Doklad=@ID", ID)))
+    End Sub
+
+    ''' <summary>The file holds what is paid in total: only the rest is booked, and a symbol of no document books nothing.</summary>
+    <Fact>
+    Public Sub ImportFromOtherIS_OnlyWhatIsNotYetPaidIsBooked()
+        Dim ID = Invoice("EDITEST2", "99000002", 1000, New Date(2026, 12, 1))
+        Value("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka, Castka_Uhrady) VALUES (@ID, '20261205', 200, 200)", ID)
+        Dim FileName = MoneyS4File(Tuple.Create("99000002", "1000.00"), Tuple.Create("99000999", "50.00"))
+        Import(FileName)
+        Assert.Equal(1000.0, Paid(ID))
+        Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Uhrady WHERE ID_Doklad=@ID", ID)))
+        ' The same file again: the invoice is paid, nothing more is booked.
+        Import(FileName)
+        Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Uhrady WHERE ID_Doklad=@ID", ID)))
+    End Sub
+
+    <Fact>
+    Public Sub ExportToOtherIS_TheIssuedDocumentsOfThePeriodAreWrittenToTheFile()
+        Invoice("EDITEST3", "99000003", 2420, New Date(2026, 11, 10))
+        Invoice("EDITEST4", "99000004", 500, New Date(2026, 11, 20), Storno:=1)
+        Invoice("EDITEST5", "99000005", 999, New Date(2026, 10, 31))
+        Dim FileName = TempFile(".csv")
+        ' As MainForm's RunModuleInternal opens ExportToOtherIS.
+        Using F As New IxleZa.EDI.FrmExport
+            F.Show()
+            Application.DoEvents()
+            Find(Of UltraComboEditor)(F, "cboExportType").Value = IxleZa.EDI.Export.ExportType.AlfaSoftVydaneDokladyCSV
+            Find(Of UltraComboEditor)(F, "cboStrediska").Value = -1
+            Find(Of UltraDateTimeEditor)(F, "dtmOd").Value = New Date(2026, 11, 1)
+            Find(Of UltraDateTimeEditor)(F, "dtmDo").Value = New Date(2026, 11, 30)
+            Find(Of Ixleza.Controls.ITextEditor)(F, "txtFile").Text = FileName
+            Dim Start = Find(Of Ixleza.Controls.IFormButton)(F, "btnStart")
+            GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Start, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            WaitFor(Function() File.Exists(FileName) AndAlso File.ReadAllText(FileName).Contains("EDITEST4"))
+        End Using
+        ' Read back: a header, then one line per document of the period in the file's own columns.
+        Dim Lines = File.ReadAllLines(FileName)
+        Dim Head = Lines(0).Split(";"c).ToList
+        Dim Rows = Lines.Skip(1).Select(Function(l) l.Split(";"c)).Where(Function(r) r(Head.IndexOf("CisloDokladu")).StartsWith("EDITEST")).ToList
+        Assert.Equal({"EDITEST3", "EDITEST4"}, Rows.Select(Function(r) r(Head.IndexOf("CisloDokladu"))).OrderBy(Function(c) c).ToArray)
+        Dim Faktura = Rows.Single(Function(r) r(Head.IndexOf("CisloDokladu")) = "EDITEST3")
+        Assert.Equal("F", Faktura(Head.IndexOf("Typ")))
+        Assert.Equal(2420.0, CDbl(Faktura(Head.IndexOf("CastkaCelkem"))))
+        Assert.Equal("10.11.2026", Faktura(Head.IndexOf("Datum")))
+        ' A cancelled invoice is listed as such, with no amounts.
+        Dim Storno = Rows.Single(Function(r) r(Head.IndexOf("CisloDokladu")) = "EDITEST4")
+        Assert.Equal("FS", Storno(Head.IndexOf("Typ")))
+        Assert.Equal(0.0, CDbl(Storno(Head.IndexOf("CastkaCelkem"))))
+    End Sub
+
+End Class
