@@ -156,4 +156,44 @@ Public Class EDITests
         Assert.Equal(0.0, CDbl(Storno(Head.IndexOf("CastkaCelkem"))))
     End Sub
 
+    ''' <summary>
+    ''' A supplier's Bosch invoice file (the EDI document 009 reads when a received invoice is added): items
+    ''' with the discount between list and net value, each delivery note named once, the surcharges as
+    ''' service items.
+    ''' </summary>
+    <Fact>
+    Public Sub EDIDocument_ABoschInvoiceFileIsReadWithItsItemsDiscountsAndDeliveryNotes()
+        Dim FileName = TempFile(".xml")
+        Dim Item = Function(Matnr As String, Kusy As String, Brutto As String, Netto As String, DL As String) _
+            New XElement("ITEM", New XElement("MATNR", Matnr), New XElement("ARKTX", "Díl " & Matnr), New XElement("FKIMG", Kusy),
+                         New XElement("KZWI1", Brutto), New XElement("NETWR", Netto), New XElement("WAERK", "CZK"),
+                         New XElement("EAN11", "123"), New XElement("VBELN_VL", DL))
+        Call New XElement("ROOT", New XElement("FAKTURA",
+            New XElement("HEADER", New XElement("VBELN", "FA2026/7"), New XElement("WAERK", "CZK"), New XElement("FKDAT", "20261203"),
+                         New XElement("AUDAT_VAUF", "20261201"), New XElement("NETWR", "1500")),
+            Item("0986494001", "2", "1000", "800", "DL1"), Item("AB123", "1", "700", "700", "DL1"),
+            New XElement("ITEM", New XElement("MATNR", "SLUZBA"), New XElement("ARKTX", "Doprava"), New XElement("FKIMG", "1"),
+                         New XElement("KZWI1", "0"), New XElement("NETWR", "0"), New XElement("VBELN_VL", "DL2")))).Save(FileName)
+
+        Dim D = IxleZa.EDI.Import.Doklady.Faktura.Bosch.ImportXML(FileName)
+        Assert.True(D.Readed)
+        Assert.Equal("FA2026/7", D.Faktura.CisloFaktury)
+        Assert.Equal(New Date(2026, 12, 3), D.Faktura.DatumVystaveni)
+        Assert.Equal(3, D.Faktura.Polozky.Count)
+        ' Codes are cut or padded to ten characters; 2 pieces for 1000 less 20 %.
+        Assert.Equal("0986494001", D.Faktura.Polozka(1).CiziKod)
+        Assert.Equal(2.0, D.Faktura.Polozka(1).Mnozstvi)
+        Assert.Equal(500.0, D.Faktura.Polozka(1).CenaMJBezDPHbezSlevy)
+        Assert.Equal(20.0, D.Faktura.Polozka(1).SlevaProcenta)
+        Assert.Equal("AB123     ", D.Faktura.Polozka(2).CiziKod)
+        Assert.Equal(0.0, D.Faktura.Polozka(2).SlevaProcenta)
+        ' An item without EAN is a service.
+        Assert.False(D.Faktura.Polozka(2).JeSluzba)
+        Assert.True(D.Faktura.Polozka(3).JeSluzba)
+        Assert.Equal({"DL1", "DL2"}, Enumerable.Range(1, D.Faktura.DodaciListy.Count).Select(Function(i) D.Faktura.DodaciList(i).CisloDL).ToArray)
+        ' A file with no invoice header is not read.
+        Call New XElement("ROOT").Save(FileName)
+        Assert.False(IxleZa.EDI.Import.Doklady.Faktura.Bosch.ImportXML(FileName).Readed)
+    End Sub
+
 End Class

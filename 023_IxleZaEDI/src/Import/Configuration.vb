@@ -17,12 +17,21 @@ Public Enum ImportType
     PohodaUhradyVydaneSK
     PohodaUhradyPrijateSK
     MoneyS4
+    ' Names 009 uses for the same formats; None: the supplier has no EDI import.
+    None = 0
+    Bosch = BoschXML
+    ObviTecCSVInvoice = ObviTec
 End Enum
 
 Public Enum DocumentType
     Faktura = 1
     DodaciList = 2
     Jiny = 3
+    Order = 4
+    ' Names 009 uses for the same documents.
+    Invoice = Faktura
+    DispatchList = DodaciList
+    Dispatch = DodaciList
 End Enum
 
 Public Structure PriplatekData

@@ -22,6 +22,20 @@ Namespace Import
             End Function
         End Class
 
+        ''' <summary>Naplní combo formáty EDI, které lze pro daný druh dokladu načíst (hodnota = ImportType).</summary>
+        Public Shared Sub FillImportType(ByVal cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Typ As DocumentType)
+            cbo.Items.Clear()
+            Select Case Typ
+                Case DocumentType.Faktura
+                    cbo.Items.Add(CInt(ImportType.BoschXML), "Bosch (XML)")
+                    cbo.Items.Add(CInt(ImportType.BoschTecLocalXML), "Bosch TecLocal (XML)")
+                    cbo.Items.Add(CInt(ImportType.ObviTec), "ObviTec (CSV)")
+                Case DocumentType.DodaciList
+                    cbo.Items.Add(CInt(ImportType.BoschXML), "Bosch (XML)")
+            End Select
+            If cbo.Items.Count > 0 Then cbo.SelectedIndex = 0
+        End Sub
+
     End Class
 
 End Namespace
