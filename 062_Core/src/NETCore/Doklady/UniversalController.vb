@@ -52,5 +52,16 @@ Public Class UniversalController
         Return r
     End Function
 
+    ''' <summary>Druh dokladu (DOKLADY.ID_DruhDokladu).</summary>
+    Public Shared Function Druh(ByVal ID As Integer) As Vydane.Enums.Druhy
+        Dim Cmd As New SqlCommand("SELECT isnull(ID_DruhDokladu, -1) FROM DOKLADY WHERE ID=@ID", Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@ID", ID)
+            Return CType(CInt(Val(Cmd.ExecuteScalar & "")), Vydane.Enums.Druhy)
+        Finally
+            Database.Close(Cmd)
+        End Try
+    End Function
+
 End Class
 End Namespace

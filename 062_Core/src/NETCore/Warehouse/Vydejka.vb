@@ -25,5 +25,16 @@ Public Class Vydejka
             Core.NETCore.Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>Číslo výdejky (DOKLADY_Prijemky.Cislo).</summary>
+    Public Shared Function Cislo(ByVal ID As Integer) As String
+        Dim cm As New SqlClient.SqlCommand("SELECT Cislo FROM DOKLADY_Prijemky WHERE ID=@ID", Core.NETCore.Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return Trim(cm.ExecuteScalar & "")
+        Finally
+            Core.NETCore.Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace
