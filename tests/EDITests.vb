@@ -196,4 +196,44 @@ Public Class EDITests
         Assert.False(IxleZa.EDI.Import.Doklady.Faktura.Bosch.ImportXML(FileName).Readed)
     End Sub
 
+    ''' <summary>
+    ''' An accounting system's export (here the universal one) writes the period's issued documents to the
+    ''' folder its settings name; received documents and documents outside the period stay out.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportToOtherIS_AnAccountingSystemExportWritesToItsFolder()
+        Dim Dir = Path.Combine(Path.GetTempPath, "editest_" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(Dir)
+        Dim Conf = Core.NETCore.Accounting.Config.Export.ExportConfig(Core.NETCore.Accounting.Config.Export.ACCOUNTING_TYPES.Universal)
+        Dim OldDir = Conf.ExportDir
+        Conf.ExportDir = Dir
+        Core.NETCore.Common.Export.Config.ConfigurationEDI.SaveEDIConfiguration(False)
+        Try
+            Invoice("EDITEST6", "99000006", 100, New Date(2026, 9, 10))
+            Invoice("EDITEST7", "99000007", 100, New Date(2026, 8, 31))
+            Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Cislo_Dokladu, Datum) VALUES (1, 1, 'EDITEST8', '20260911')")
+            Using F As New IxleZa.EDI.FrmExport
+                F.Show()
+                Application.DoEvents()
+                Find(Of UltraComboEditor)(F, "cboExportType").Value = IxleZa.EDI.Export.ExportType.Universal
+                Find(Of UltraComboEditor)(F, "cmbTypDoc1").Value = CInt(Core.NETCore.Accounting.Config.Export.DOC_TYPES_EXPORTFORM.Vydane)
+                Find(Of UltraComboEditor)(F, "cmbZahranicni").Value = CInt(Core.NETCore.Accounting.Config.Export.EXPORT_FOREIGN_DOC.Vse)
+                Find(Of UltraComboEditor)(F, "cboStrediska").Value = -1
+                Find(Of UltraDateTimeEditor)(F, "dtmOd").Value = New Date(2026, 9, 1)
+                Find(Of UltraDateTimeEditor)(F, "dtmDo").Value = New Date(2026, 9, 30)
+                Dim Start = Find(Of Ixleza.Controls.IFormButton)(F, "btnStart")
+                GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Start, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                WaitFor(Function() Directory.GetFiles(Dir).Length > 0 AndAlso Find(Of Ixleza.Controls.IFormButton)(F, "btnStart").Enabled)
+            End Using
+            Dim Text = File.ReadAllText(Directory.GetFiles(Dir).Single)
+            Assert.Contains("EDITEST6", Text)
+            Assert.DoesNotContain("EDITEST7", Text)
+            Assert.DoesNotContain("EDITEST8", Text)
+        Finally
+            Conf.ExportDir = OldDir
+            Core.NETCore.Common.Export.Config.ConfigurationEDI.SaveEDIConfiguration(False)
+            Directory.Delete(Dir, True)
+        End Try
+    End Sub
+
 End Class

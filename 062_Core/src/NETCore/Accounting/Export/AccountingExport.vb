@@ -35,11 +35,15 @@ Namespace NETCore.Accounting.Export
                     Return
                 End If
                 RaiseEvent OnProgress(2, 1, "Načtení dokladů", 1, 0, "")
-                Dim sql As New StringBuilder("SELECT D.ID, D.Cislo_Dokladu, D.Datum, D.ID_TypDokladu, D.ID_DruhDokladu, D.ID_Kontakt FROM DOKLADY D WHERE D.Datum >= @Od AND D.Datum < @Do")
+                Dim sql As New StringBuilder("SELECT D.ID, D.Cislo_Dokladu, D.Datum, D.ID_TypDokladu, D.ID_DruhDokladu, D.ID_Kontakt, D.VariabilniSymbol, D.Castka FROM DOKLADY D WHERE D.Datum >= @Od AND D.Datum < @Do")
                 If IDStredisko > 0 Then sql.Append(" AND D.ID_Stredisko = @Stredisko")
                 Select Case DocTypes
-                    Case Config.Export.DOC_TYPES_EXPORTFORM.Vydane : sql.Append(" AND D.ID_TypDokladu = 1")
-                    Case Config.Export.DOC_TYPES_EXPORTFORM.Prijate : sql.Append(" AND D.ID_TypDokladu = 2")
+                    Case Config.Export.DOC_TYPES_EXPORTFORM.Vydane : sql.Append(" AND D.ID_TypDokladu = 2")
+                    Case Config.Export.DOC_TYPES_EXPORTFORM.Prijate : sql.Append(" AND D.ID_TypDokladu = 1")
+                End Select
+                Select Case Foreign
+                    Case Config.Export.EXPORT_FOREIGN_DOC.Tuzemske : sql.Append(" AND isnull(D.Je_Zahranicni, 0) = 0")
+                    Case Config.Export.EXPORT_FOREIGN_DOC.Zahranicni : sql.Append(" AND isnull(D.Je_Zahranicni, 0) = 1")
                 End Select
                 sql.Append(" ORDER BY D.Datum, D.ID")
                 Dim dt As New DataTable("Doklady")

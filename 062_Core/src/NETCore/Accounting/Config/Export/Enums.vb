@@ -2,17 +2,18 @@ Namespace NETCore.Accounting.Config.Export
 
     ''' <summary>Účetní systémy, do nichž se exportují doklady (EDI export).</summary>
     Public Enum ACCOUNTING_TYPES
-        HeliosOrange = 1
-        HELIOS_ORANGE = 1
-        MoneyS3 = 2
-        MONEY_S3 = 2
-        MoneyS4 = 3
-        MONEY_S4 = 3
-        Caesar = 4
-        Pohoda = 5
-        PohodaXml = 5
-        Symfonia = 6
-        Universal = 7
+        ' Stejná čísla jako ExportType v 023, která FrmExport předává (i náhledu) jako účetní systém.
+        HeliosOrange = 1000
+        HELIOS_ORANGE = 1000
+        MoneyS4 = 2000
+        MONEY_S4 = 2000
+        MoneyS3 = 3000
+        MONEY_S3 = 3000
+        Caesar = 4000
+        Pohoda = 5000
+        PohodaXml = 5000
+        Symfonia = 6000
+        Universal = 9000
     End Enum
 
     Public Enum DOC_TYPES_EXPORTFORM
