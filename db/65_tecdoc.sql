@@ -47,6 +47,7 @@ GO
 -- VAT rates (Hodnota in per cent).
 CREATE TABLE GLOBAL_DPH_Sazby (
     ID int IDENTITY(1,1) PRIMARY KEY,
+    IDKey int NULL,
     Hodnota float NULL
 )
 GO

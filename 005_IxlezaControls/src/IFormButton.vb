@@ -102,6 +102,8 @@ Public Class IFormButton
         Office12 = Blue
         VS2010 = SeaGrass
         Green = 3
+        Default1 = Silver
+        Enhanced = Blue
     End Enum
 
     Public Enum ButtonState

@@ -902,6 +902,7 @@ Public Class IFormMainBar
         CurrenMonth = 20
         Ytd = 21
         markYear = 21
+        Monthly = CurrentMonth
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -56,4 +56,5 @@ Public Enum SearchOptions
     Contained = Contains
     scoClearBeforeSearch = StartWith
     [Equals] = Exact
+    All = Contains
 End Enum

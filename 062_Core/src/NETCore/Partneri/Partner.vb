@@ -846,5 +846,30 @@ Public Class Partner
     End Function
 #End Region
 
+
+    ''' <summary>Bankovní účet partnera v dané měně.</summary>
+    Public Shared Function BankovniUcet(ByVal ID As Integer, ByVal IDMena As Integer) As Core.Shared.Setting.Structures.NastaveniBankovnihoUctu
+        Return Core.Shared.Setting.SettingForBankaPokladnaUhrady.BankovniUcet(ID, IDMena)
+    End Function
+
+
+
+    ''' <summary>Splatnost faktur partnera ve dnech (SYSTEM_Kontakty.Splatnost, jinak 14).</summary>
+    Public Shared Function Maturity(ByVal ID As Integer) As Integer
+        Dim v As Object = Sloupec(ID, "SELECT Splatnost FROM SYSTEM_Kontakty WHERE ID=@ID")
+        Return If(v Is Nothing OrElse IsDBNull(v), 14, CInt(v))
+    End Function
+
+
+
+    Private Shared Function Sloupec(ByVal ID As Integer, ByVal Sql As String) As Object
+        Dim cm As New SqlCommand(Sql, Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

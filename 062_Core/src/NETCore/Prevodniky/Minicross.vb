@@ -12,6 +12,8 @@ Public Class Minicross
         Public Kod As String
         Public Znacka As String
         Public Prefix As String
+        ''' <summary>Cislo, pod nimz kartu vede dodavatel (jako Kod).</summary>
+        Public CisloDodavatele As String
     End Structure
 
     Private Shared Function Nacti(ByVal Where As String, ByVal ParamArray Hodnoty() As Object) As MinicrossItem
@@ -119,5 +121,29 @@ Public Class Minicross
         End Try
     End Function
 
+
+
+    ''' <summary>
+    ''' Číslo dodavatele pro skupinu (kartu) GroupID. Exact: jen platné záznamy (Is_True = 1). Bez záznamu vrátí
+    ''' prázdnou položku.
+    ''' </summary>
+    Public Shared Function FindItemWithExactionByGroupID(ByVal GroupID As Integer, ByVal IDDodavatel As Integer, ByVal Exact As Boolean) As MinicrossItem
+        Dim r As New MinicrossItem
+        Dim cmd As New SqlCommand("SELECT TOP 1 isnull(Prefix,'') AS Prefix, isnull(Cizi_Kod,'') AS Cizi_Kod FROM SYSTEM_Kontakty_Cross " &
+                                  "WHERE ID_Produkt=@Skupina AND ID_Kontakt=@Dodavatel AND (@Exact = 0 OR isnull(Is_True,0) = 1) ORDER BY isnull(Is_True,0) DESC, ID", Core.NETCore.Database.Connection)
+        cmd.Parameters.AddWithValue("@Skupina", GroupID)
+        cmd.Parameters.AddWithValue("@Dodavatel", IDDodavatel)
+        cmd.Parameters.AddWithValue("@Exact", If(Exact, 1, 0))
+        Dim rd As SqlDataReader = cmd.ExecuteReader
+        Try
+            If rd.Read Then
+                r.Prefix = Trim(rd("Prefix") & "")
+                r.CisloDodavatele = Trim(rd("Cizi_Kod") & "")
+            End If
+        Finally
+            Core.NETCore.Database.Close(rd, cmd)
+        End Try
+        Return r
+    End Function
 End Class
 End Namespace

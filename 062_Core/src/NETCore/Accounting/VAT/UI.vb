@@ -27,5 +27,29 @@ Public Class UI
         Return GetDPHValue(IDSazba)
     End Function
 
+
+    ''' <summary>Platna zakladni sazba (IDKey 1; 4 a 5 jsou drivejsi sazby, jak je cte 038).</summary>
+    Public Shared ReadOnly Property DPHSazbaZakladni As Double
+        Get
+            Return Sazba(1)
+        End Get
+    End Property
+
+    ''' <summary>Platna snizena sazba (IDKey 2).</summary>
+    Public Shared ReadOnly Property DPHSazbaSnizena As Double
+        Get
+            Return Sazba(2)
+        End Get
+    End Property
+
+    Private Shared Function Sazba(ByVal Typ As Integer) As Double
+        Dim cmd As New SqlCommand("SELECT TOP 1 Hodnota FROM GLOBAL_DPH_Sazby WHERE IDKey=@Typ ORDER BY ID DESC", Core.NETCore.Database.Connection)
+        Try
+            cmd.Parameters.AddWithValue("@Typ", Typ)
+            Return Val(cmd.ExecuteScalar & "")
+        Finally
+            Core.NETCore.Database.Close(cmd)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -28,5 +28,15 @@ Public Class Doklad
             End Try
         End Get
     End Property
+
+    Public Shared Function CisloDokladu(ByVal ID As Integer) As String
+        Dim cmd As New SqlCommand("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", Core.NETCore.Database.Connection)
+        Try
+            cmd.Parameters.AddWithValue("@ID", ID)
+            Return Trim(cmd.ExecuteScalar & "")
+        Finally
+            Core.NETCore.Database.Close(cmd)
+        End Try
+    End Function
 End Class
 End Namespace
