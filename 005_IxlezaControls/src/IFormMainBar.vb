@@ -882,6 +882,9 @@ Public Class IFormMainBar
         ThisWeek = LastWeek
         StartMonth = CurrentMonth
         CurrentYear = ThisYear
+        ThisMonthStart = CurrentMonth
+        ' Zadny rozsah: editory datumu zustanou, jak jsou.
+        [Next] = 0
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -107,6 +107,9 @@ Public Class NPrintForm
         _none
         _NextTabControl
         _PrintClick
+        ' Jmena z designeru jinych verzi formulare.
+        Tab = _NextTabControl
+        PrintGroup = _PrintClick
     End Enum
 
 

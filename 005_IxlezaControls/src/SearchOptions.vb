@@ -31,6 +31,7 @@ Public Enum SearchOptions
     ''' StartWith.
     ''' </summary>
     StartsFrom = StartWith
+    None = StartWith
     InHeader = StartWith
     DateRange = StartWith
     OptionsToolsFilter = StartWith

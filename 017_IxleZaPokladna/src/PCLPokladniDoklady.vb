@@ -358,7 +358,7 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
     '''     Odstraní doklad z databáze
     ''' </summary>
     ''' <param name="ID">ID pokladního dokladu</param>
-    Overloads Function Delete(ID As Int32) As Boolean
+    Overrides Function Delete(ID As Int32) As Boolean
 
         ' Deletes a document only after the fiscal-print check, the permission check and the
         ' payment removal all pass.

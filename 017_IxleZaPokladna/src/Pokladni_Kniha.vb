@@ -589,7 +589,7 @@ Public Class Pokladni_Kniha
     ''' Same sums over a date range. Both bounds are inclusive whole days: DatumOd from 00:00:00 and
     ''' DatumDo up to 23:59:59, written as dd.MM.yyyy literals.
     ''' </summary>
-    Private ReadOnly Property StavPokladnyFirmy(ByVal DatumOd As DateTime, ByVal DatumDo As DateTime, ByVal IDMena As Integer) As Double
+    Private ReadOnly Property StavPokladnyFirmy(ByVal DatumOd As Date, ByVal DatumDo As Date, ByVal IDMena As Integer) As Double
         Get
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = NETCore.Database.Connection

@@ -46,7 +46,7 @@ Public Class Tisk_Likvidace
    ''' </summary>
    Private Sub CboDokument_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboDokument.ValueChanged
       Try
-         Dim xml As Core.Setting.Structures.PrintDocumentSetting
+         Dim xml As Core.Shared.Setting.Structures.PrintDocumentSetting
          xml = Core.Setting.SettingForPrint.DocumentSetting(CInt(CboDokument.SelectedItem.DataValue))
          nm_Kopie.Value = xml.Copies
          Me.Set_Printer(xml.Printer)

@@ -46,7 +46,7 @@ Public Class Tisk_Pokladna
         Try
             ' Any failure here leaves the previously shown copies, printer, quality and source
             ' unchanged.
-            Dim Val As Core.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
+            Dim Val As Core.Shared.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
             nm_Kopie.Value = Val.Copies
             Set_Printer(Val.Printer)
             ' Fully qualified because the local Val hides the function. Non-numeric stored text

@@ -242,7 +242,7 @@ Public Class Tisk_PrijmovyDoklad
         ' Errors are swallowed, so with no selection or no stored setting the copies and printer
         ' keep their previous values.
         Try
-            Dim printsetting As Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(CInt(CboDokument.SelectedItem.DataValue))
+            Dim printsetting As Core.Shared.Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(CInt(CboDokument.SelectedItem.DataValue))
             nm_Kopie.Value = printsetting.Copies
             Set_Printer(printsetting.Printer)
         Catch

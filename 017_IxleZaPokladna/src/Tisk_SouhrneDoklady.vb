@@ -186,7 +186,7 @@ Public Class Tisk_SouhrneDoklady
     ''' </summary>
     Private Sub CboDokument_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboDokument.ValueChanged
         Try
-            Dim tmpPrint As Core.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
+            Dim tmpPrint As Core.Shared.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
 
             nm_Kopie.Value = tmpPrint.Copies
 

@@ -276,7 +276,7 @@ Public Class Tisk_VydajovyDoklad
     Private Sub CboDokument_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboDokument.ValueChanged
 
         Try
-            Dim printSetting As Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
+            Dim printSetting As Core.Shared.Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
             nm_Kopie.Value = printSetting.Copies
 
             Set_Printer(printSetting.Printer)

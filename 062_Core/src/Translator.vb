@@ -30,6 +30,15 @@ Public Class Translator
                "WHEN 4 THEN N'Přislíbena podpora' WHEN 5 THEN N'Čeká na podporu' WHEN 6 THEN N'Schváleno' WHEN 7 THEN N'Změněno' ELSE N'' END as " & [Alias]
     End Function
 
+    ''' <summary>
+    ''' Vyraz T-SQL s nazvem stavu zapisu dokladu ve fiskalnim modulu (kontrola FM: 0 a 1 zapsano,
+    ''' 2 zapsano jiny den, 3 vystaveno jiny den, 4 nezapsano), pojmenovany Alias.
+    ''' </summary>
+    Public Shared Function TSQLFMRecordControlStates(ByVal Column As String, ByVal [Alias] As String) As String
+        Return "CASE " & Column & " WHEN 0 THEN N'Zapsáno' WHEN 1 THEN N'Zapsáno' WHEN 2 THEN N'Zapsáno jiný den' " &
+               "WHEN 3 THEN N'Vystaveno jiný den' WHEN 4 THEN N'Nezapsáno' ELSE N'' END as " & [Alias]
+    End Function
+
     ''' <summary>Vyraz T-SQL s prekladem textoveho sloupce do jazyka aplikace; texty se drzi v jednom jazyce, takze je to sloupec sam.</summary>
     Public Shared Function TSQLDynamic(ByVal Column As String) As String
         Return Column

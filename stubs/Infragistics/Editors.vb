@@ -173,6 +173,7 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' <summary>Number editor: Value is the parsed number (Nothing when empty).</summary>
     Public Class UltraNumericEditor
         Inherits UltraTextEditor
+        Public Property ButtonAppearance As New Appearance
         Public Property NumericType As NumericType = NumericType.Integer
         Public Property FormatString As String = ""
         Public Property MaskInput As String = ""

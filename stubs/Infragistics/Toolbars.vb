@@ -278,6 +278,7 @@ Namespace Infragistics.Win.UltraWinToolbars
             End Get
             Set(value As OptionSet)
                 CType(Root, StateButtonTool)._set = value
+                If value IsNot Nothing AndAlso Not value.Members.Contains(CType(Root, StateButtonTool)) Then value.Members.Add(CType(Root, StateButtonTool))
             End Set
         End Property
         Public Property OptionSetKey As String
@@ -476,6 +477,13 @@ Namespace Infragistics.Win.UltraWinToolbars
         End Sub
         Public Property AllowAllUp As Boolean
         Public ReadOnly Property Key As String
+        Friend ReadOnly Members As New List(Of StateButtonTool)
+        ''' <summary>The checked tool of the set (Nothing when none is).</summary>
+        Public ReadOnly Property SelectedTool As StateButtonTool
+            Get
+                Return Members.FirstOrDefault(Function(t) t.Checked)
+            End Get
+        End Property
     End Class
     Public Class OptionSetsCollection
         Inherits KeyedItems(Of OptionSet)

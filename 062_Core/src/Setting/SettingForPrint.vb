@@ -30,5 +30,21 @@ Public Class SettingForPrint
         Return Result
     End Function
 
+    ''' <summary>
+    ''' Pokladni doklad vytisteny pres fiskalni modul se tiskne i standardne na tiskarnu (radek
+    ''' Z_SYSTEM_GLOBAL_SETTING 100017001; chybejici radek = ne).
+    ''' </summary>
+    Public Shared ReadOnly Property FiskalPrintStandartniPokladniDoklad() As Boolean
+        Get
+            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", Global.Core.NETCore.Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@ID", 100017001)
+                Return Val(Cmd.ExecuteScalar & "") <> 0
+            Finally
+                Global.Core.NETCore.Database.Close(Cmd)
+            End Try
+        End Get
+    End Property
+
 End Class
 End Namespace

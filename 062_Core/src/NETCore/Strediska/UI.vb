@@ -24,5 +24,23 @@ Public Class UI
         Cbo.Value = IDStredisko
     End Sub
 
+    ''' <summary>
+    ''' ID vsech stredisek (PROVOZOVNY_CIS_Strediska) v poradi cisla a nazvu.
+    ''' </summary>
+    Public Shared Function BranchList() As List(Of Integer)
+        Dim Result As New List(Of Integer)
+        Dim cm As New SqlCommand("SELECT ID FROM PROVOZOVNY_CIS_Strediska ORDER BY Number, Nazev", Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            rd = cm.ExecuteReader
+            While rd.Read
+                Result.Add(CInt(rd("ID")))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Return Result
+    End Function
+
 End Class
 End Namespace

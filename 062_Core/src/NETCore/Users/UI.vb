@@ -11,7 +11,7 @@ Public Class UI
     Public Shared Function GetList(ByVal Typ As Enums.UserTypes, ByVal VcetneArchivovanych As Boolean, ByVal VcetneSkrytych As Boolean) As Collection
         Dim Result As New Collection
         Dim cm As New SqlCommand("SELECT S.ID FROM v_UZIVATELE_Seznam S LEFT JOIN UZIVATELE U ON U.ID=S.ID " &
-                                 "WHERE (@Typ<>2 OR isnull(S.Je_Zamestnanec,0)=1) " &
+                                 "WHERE (@Typ<>2 OR isnull(S.Je_Zamestnanec,0)=1) AND (@Typ<>4 OR isnull(U.Is_Pokladna,0)=1) " &
                                  "AND (@Archiv=1 OR isnull(U.Archivace,0)=0) " &
                                  "AND (@Skryte=1 OR isnull(S.SystemHidden,0)=0) ORDER BY S.Uzivatel", Database.Connection)
         cm.Parameters.AddWithValue("@Typ", CInt(Typ))
@@ -40,6 +40,48 @@ Public Class UI
         Next
         Cbo.Value = IDVybrany
     End Sub
+
+    ''' <summary>
+    ''' Osoby daneho druhu (ID, jmeno) podle GetList. S JenZadany jen osoba IDUzivatel; s
+    ''' VcetneZadaneho je v seznamu IDUzivatel, i kdyz do druhu nepatri; s PrazdnaPolozka je na
+    ''' zacatku polozka -1.
+    ''' </summary>
+    Public Shared Function GetListOfUsers(ByVal IDUzivatel As Integer, ByVal Typ As Enums.UserTypes, ByVal VcetneArchivovanych As Boolean, ByVal VcetneSkrytych As Boolean, ByVal VcetneZadaneho As Boolean, ByVal PrazdnaPolozka As Boolean, ByVal JenZadany As Boolean) As SortedList(Of Integer, String)
+        Dim Result As New SortedList(Of Integer, String)
+        If PrazdnaPolozka Then Result.Add(-1, " ")
+        If JenZadany Then
+            If IDUzivatel > 0 Then Result.Add(IDUzivatel, User.JmenoUzivatele(IDUzivatel, ""))
+            Return Result
+        End If
+        For Each ID As Integer In GetList(Typ, VcetneArchivovanych, VcetneSkrytych)
+            Result(ID) = User.JmenoUzivatele(ID, "")
+        Next
+        If VcetneZadaneho AndAlso IDUzivatel > 0 AndAlso Not Result.ContainsKey(IDUzivatel) Then Result.Add(IDUzivatel, User.JmenoUzivatele(IDUzivatel, ""))
+        Return Result
+    End Function
+
+    ''' <summary>
+    ''' Okno s vyberem osoby daneho druhu (podle GetList), vybrana je IDVybrany; vraci ID vybrane
+    ''' osoby, nebo -1 pri zruseni.
+    ''' </summary>
+    Public Shared Function List(ByVal IDVybrany As Integer, ByVal Typ As Enums.UserTypes, ByVal VcetneArchivovanych As Boolean, ByVal VcetneSkrytych As Boolean) As Integer
+        Using f As New Form, l As New ListBox, ok As New Button, storno As New Button
+            f.Text = "Výběr osoby" : f.FormBorderStyle = FormBorderStyle.FixedDialog
+            f.StartPosition = FormStartPosition.CenterScreen : f.ClientSize = New Size(300, 330)
+            f.MinimizeBox = False : f.MaximizeBox = False
+            l.SetBounds(10, 10, 280, 280) : l.DisplayMember = "Value" : l.ValueMember = "Key"
+            For Each ID As Integer In GetList(Typ, VcetneArchivovanych, VcetneSkrytych)
+                l.Items.Add(New KeyValuePair(Of Integer, String)(ID, User.JmenoUzivatele(ID, "")))
+                If ID = IDVybrany Then l.SelectedIndex = l.Items.Count - 1
+            Next
+            ok.Text = "OK" : ok.DialogResult = DialogResult.OK : ok.SetBounds(130, 300, 75, 23)
+            storno.Text = "Storno" : storno.DialogResult = DialogResult.Cancel : storno.SetBounds(215, 300, 75, 23)
+            f.Controls.AddRange(New Control() {l, ok, storno})
+            f.AcceptButton = ok : f.CancelButton = storno
+            If f.ShowDialog <> DialogResult.OK OrElse l.SelectedItem Is Nothing Then Return -1
+            Return CType(l.SelectedItem, KeyValuePair(Of Integer, String)).Key
+        End Using
+    End Function
 
     ''' <summary>
     ''' Zepta se prihlaseneho uzivatele na heslo; True, kdyz zadane heslo souhlasi s jeho uctem

@@ -11,5 +11,12 @@ Public Class Currency
             Return MainCurrency
         End Get
     End Property
+
+    ''' <summary>Mena IDCurrency, jako Currency(IDCurrency).</summary>
+    Public Shared ReadOnly Property Currencies(ByVal IDCurrency As Integer) As CurrencyInfo
+        Get
+            Return Currency(IDCurrency)
+        End Get
+    End Property
 End Class
 End Namespace

@@ -21,5 +21,9 @@ Public Enum AttachDocType
     ZamProc = 35
     ''' <summary>Prilohy nakladoveho listu (DOPRAVA_NakladoveListy); seznam listu pocita prilohy druhu 9.</summary>
     AttachDoc_Dokument_NakladovyList = 9
+    ''' <summary>Pokladni doklad (prijmovy i vydajovy; jejich seznamy ctou prilohy typu 7).</summary>
+    Prijmovy_pokladní_dokald = 7
+    PrijmovyDoklad = 7
+    VydajovyPokladni_doklad = 7
 End Enum
 End Namespace

@@ -17,5 +17,13 @@ Public Enum UserTypes
     Obchodnik = 3
     ''' <summary>Obchodnici, jako Obchodnik.</summary>
     Salesman = 3
+    ''' <summary>Osoby s pokladnou (UZIVATELE.Is_Pokladna).</summary>
+    Cashdesk = 4
+    Pokladník = Cashdesk
+    ''' <summary>Vsechny osoby, jako All.</summary>
+    Users = All
+    Personal = All
+    ''' <summary>Zamestnanci, jako Employee.</summary>
+    Zam = Employee
 End Enum
 End Namespace

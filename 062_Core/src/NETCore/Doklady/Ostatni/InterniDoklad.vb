@@ -1,0 +1,24 @@
+Namespace NETCore.Doklady.Ostatni
+''' <summary>
+''' Interni doklad: doklad (DOKLADY) typu 8 s druhem interniho dokladu ID_TypIntDokladu
+''' (DOKLADY_CIS_InterniDoklady).
+''' </summary>
+Public Class InterniDoklad
+    ''' <summary>
+    ''' Zalozi interni doklad druhu IDTyp (-1 = bez druhu) s dnesnim datem, poznamkou a prihlasenym
+    ''' uzivatelem; vraci jeho ID.
+    ''' </summary>
+    Public Shared Function Create(ByVal IDTyp As Integer, ByVal Poznamka As String) As Integer
+        Dim Cmd As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_TypIntDokladu, Datum, Poznamka, ID_Uzivatel) VALUES (8, @IDTyp, @Datum, @Poznamka, @IDUzivatel); SELECT SCOPE_IDENTITY()", Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@IDTyp", If(IDTyp > 0, CObj(IDTyp), DBNull.Value))
+            Cmd.Parameters.AddWithValue("@Datum", Now.Date)
+            Cmd.Parameters.AddWithValue("@Poznamka", Poznamka)
+            Cmd.Parameters.AddWithValue("@IDUzivatel", CurrentConnection.mdCurrent.User.ID)
+            Return CInt(Val(Cmd.ExecuteScalar & ""))
+        Finally
+            Database.Close(Cmd)
+        End Try
+    End Function
+End Class
+End Namespace

@@ -1,0 +1,14 @@
+Namespace NETCore.Payments.Enums
+''' <summary>
+''' Druh uhrady (DOKLADY_Uhrady.ID_Uhrada_Typ): uhrady pokladnimi doklady jsou 2 (prijmovy) a 20
+''' (vydajovy), jak je ctou seznamy pokladnich dokladu.
+''' </summary>
+Public Enum PaymentDocTypes
+    ''' <summary>Prijmovy pokladni doklad (vydane zalohove platby).</summary>
+    VydaneZalohovePlatby = 2
+    Receipt = 2
+    ''' <summary>Vydajovy pokladni doklad (prijate zalohove platby).</summary>
+    PrijateZalohovePlatby = 20
+    Vydajovy = 20
+End Enum
+End Namespace

@@ -1,0 +1,36 @@
+Namespace Uhrady
+''' <summary>
+''' Uhrada dokladu (radek DOKLADY_Uhrady).
+''' </summary>
+Public Class Uhrada
+    ''' <summary>
+    ''' Zapise uhradu dokladu IDDoklad platbou IDUhrada (napr. pokladnim dokladem) druhu Typ, formou
+    ''' uhrady IDFormaUhrady, v mene IDMena: Castka je v mene dokladu (Castka_Cizi), v zakladni mene
+    ''' je Castka * Kurz (Kurz pod 0 = 1). Vraci ID uhrady. Automaticky a Zauctovat ukladaji priznaky
+    ''' uhrady.
+    ''' </summary>
+    Public Shared Function Create(ByVal IDDoklad As Integer, ByVal IDUhrada As Integer, ByVal Typ As NETCore.Payments.Enums.PaymentDocTypes, ByVal IDFormaUhrady As Integer, ByVal IDMena As Integer, ByVal Castka As Double, ByVal Datum As Date, ByVal Poznamka As String, ByVal Automaticky As Boolean, ByVal Kurz As Double, ByVal Zauctovat As Boolean) As Integer
+        If Kurz < 0 Then Kurz = 1
+        Dim Cmd As New SqlCommand("INSERT INTO DOKLADY_Uhrady (ID_Doklad, ID_Uhrada, ID_Uhrada_Typ, ID_FormaUhrady, ID_Mena, Castka_Cizi, Castka, Kurz, Datum, Poznamka, Automaticky, Zauctovat, ID_Uzivatel) " &
+                                  "VALUES (@IDDoklad, @IDUhrada, @Typ, @IDFormaUhrady, @IDMena, @Castka, @CastkaZakladni, @Kurz, @Datum, @Poznamka, @Automaticky, @Zauctovat, @IDUzivatel); SELECT SCOPE_IDENTITY()", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@IDDoklad", IDDoklad)
+            Cmd.Parameters.AddWithValue("@IDUhrada", IDUhrada)
+            Cmd.Parameters.AddWithValue("@Typ", CInt(Typ))
+            Cmd.Parameters.AddWithValue("@IDFormaUhrady", IDFormaUhrady)
+            Cmd.Parameters.AddWithValue("@IDMena", IDMena)
+            Cmd.Parameters.AddWithValue("@Castka", Castka)
+            Cmd.Parameters.AddWithValue("@CastkaZakladni", Castka * Kurz)
+            Cmd.Parameters.AddWithValue("@Kurz", Kurz)
+            Cmd.Parameters.AddWithValue("@Datum", Datum)
+            Cmd.Parameters.AddWithValue("@Poznamka", Poznamka)
+            Cmd.Parameters.AddWithValue("@Automaticky", If(Automaticky, 1, 0))
+            Cmd.Parameters.AddWithValue("@Zauctovat", If(Zauctovat, 1, 0))
+            Cmd.Parameters.AddWithValue("@IDUzivatel", CurrentConnection.mdCurrent.User.ID)
+            Return CInt(Val(Cmd.ExecuteScalar & ""))
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
+End Class
+End Namespace
