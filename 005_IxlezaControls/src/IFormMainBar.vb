@@ -849,7 +849,7 @@ Public Class IFormMainBar
     ''' SortedList orders by key, so the OR chain follows key order, not the order of the Add calls.
     ''' </summary>
     Private SearchColumnsText As New SortedList(Of String, SearchColumn)
-    Private SearchColumnsDate As SortedList(Of String, SearchColumn)
+    Private SearchColumnsDate As New SortedList(Of String, SearchColumn)
     Private Class SearchColumn
         Public Property Key As String = ""
         Public Property Text As String = ""
@@ -883,8 +883,8 @@ Public Class IFormMainBar
         StartMonth = CurrentMonth
         CurrentYear = ThisYear
         ThisMonthStart = CurrentMonth
-        ' Zadny rozsah: editory datumu zustanou, jak jsou.
-        [Next] = 0
+        ' Denni prehledy (kontrola fiskalniho modulu) zacinaji dnesnim dnem.
+        [Next] = LastDay
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -379,6 +379,16 @@ Namespace Infragistics.Win.UltraWinEditors
                 End Try
             End Set
         End Property
+        ''' <summary>A transparent colour, which the combo box cannot show, leaves the control's own.</summary>
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If value.A < 255 Then Return
+                MyBase.BackColor = value
+            End Set
+        End Property
         Private _app As AppearanceHolder
         Private _syncing As Boolean
         Public Event ValueChanged As EventHandler

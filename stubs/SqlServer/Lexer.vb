@@ -111,6 +111,15 @@ Public Module Lexer
                     i += 1
                 End If
                 Dim t = sql.Substring(start, i - start)
+                ' SQL Server also reads a comparison split by blanks ("< =", "< >") as one operator.
+                If t = "<" OrElse t = ">" OrElse t = "!" Then
+                    Dim j = i
+                    While j < n AndAlso (sql(j) = " "c OrElse sql(j) = ControlChars.Tab) : j += 1 : End While
+                    If j > i AndAlso j < n AndAlso (sql(j) = "="c OrElse (t = "<" AndAlso sql(j) = ">"c)) Then
+                        t &= sql(j)
+                        i = j + 1
+                    End If
+                End If
                 list.Add(New Token(TokKind.Op, t, t, sp))
             End If
             sp = False

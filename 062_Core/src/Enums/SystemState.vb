@@ -16,9 +16,10 @@ Public Enum SystemState
     Initialized = AP_WORKING
     ''' <summary>Program bezi (po prihlaseni), jako AP_WORKING.</summary>
     BEZI = AP_WORKING
-    ''' <summary>Edice programu podle licence (zkusebni, premium, transakcni); start je tady nenastavuje.</summary>
+    ''' <summary>Program zpracovava doklady (po prihlaseni), jako AP_WORKING; pokladna se nacita jen v nem.</summary>
+    Transaction = AP_WORKING
+    ''' <summary>Edice programu podle licence (zkusebni, premium); start je tady nenastavuje.</summary>
     Trial = 10
     Premium = 11
-    Transaction = 12
 End Enum
 End Namespace

@@ -1,0 +1,138 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+Imports IxleZa.Pokladna
+
+''' <summary>
+''' Menu keys PRIJMOVE_DOKLADY, VYDAJOVE_DOKLADY and POKLADNY_KNIHA and the tools Pokladna and
+''' FMKontrola (IxleZa.Pokladna) through 017's own code on the SQL Server stand-in: the voucher
+''' lists, the cash book with its balance, the user's till and the fiscal control list.
+''' </summary>
+<Collection("Start")>
+Public Class PokladnaTests
+    Implements IDisposable
+
+    Private ReadOnly Vouchers As New List(Of Integer)
+    Private ReadOnly Den As Date = Date.Today
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, -1)
+        Core.CoreProperties.CoreInfo.State = Core.Enums.SystemState.AP_WORKING
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each ID In Vouchers
+            Value("DELETE FROM DOKLADY_PrijmoveDoklady WHERE ID=@ID", ID)
+        Next
+        Value("DELETE FROM SYSTEM_FiskalSetting WHERE Nazev LIKE 'Kasa.%'")
+    End Sub
+
+#Region "Helpers"
+    ''' <summary>A voucher of kind Druh (1 income, 2 expense, 4 transfer, 9 opening balance) in CZK.</summary>
+    Private Function Voucher(Druh As Integer, Castka As Double, Ucel As String, Optional Datum As Date = Nothing, Optional IDUzivatel As Integer = 1, Optional IDUzivatel2 As Object = Nothing) As Integer
+        If Datum = Nothing Then Datum = Den
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("INSERT INTO DOKLADY_PrijmoveDoklady (ID_Druh, Castka, Castka_Zakladni, Kurz, Ucel, Cislo, ID_Mena, Datum, ID_Uzivatel, ID_Uzivatel_2, Podepsano) VALUES (@Druh, @Castka, @Castka, 1, @Ucel, @Ucel, 1, @Datum, @U, @U2, 1); SELECT SCOPE_IDENTITY()", cn)
+            cm.Parameters.AddWithValue("@Druh", Druh)
+            cm.Parameters.AddWithValue("@Castka", Castka)
+            cm.Parameters.AddWithValue("@Ucel", Ucel)
+            cm.Parameters.AddWithValue("@Datum", Datum)
+            cm.Parameters.AddWithValue("@U", IDUzivatel)
+            cm.Parameters.AddWithValue("@U2", If(IDUzivatel2, DBNull.Value))
+            Dim ID = CInt(cm.ExecuteScalar)
+            Vouchers.Add(ID)
+            Return ID
+        End Using
+    End Function
+
+    Private Shared Function Open(Of T As Form)(F As T) As T
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    Private Shared Function Ucely(Grd As UltraGrid) As List(Of String)
+        Return Grd.Rows.Cast(Of UltraGridRow).Select(Function(r) Convert.ToString(r.Cells("Ucel").Value)).ToList()
+    End Function
+
+    Private Shared Function Castka(Hodnota As Double) As String
+        Return Format(Hodnota, "# ### ##0.00") & " Kč"
+    End Function
+
+    ''' <summary>The toolbar or menu item of Caption.</summary>
+    Private Shared Function Tool(F As Control, Caption As String) As ToolStripItem
+        Return Strips(F).SelectMany(Function(s) Items(s.Items)).First(Function(i) i.Text = Caption)
+    End Function
+
+    Private Shared Function Strips(c As Control) As IEnumerable(Of ToolStrip)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) Strips(x).Concat(If(TypeOf x Is ToolStrip, {DirectCast(x, ToolStrip)}, {})))
+    End Function
+
+    Private Shared Function Items(c As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return c.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, Items(DirectCast(i, ToolStripDropDownItem).DropDownItems), {})))
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub PrijmoveDoklady_ListsTheIncomeVouchers()
+        Voucher(1, 150, "Tržba hotově")
+        Voucher(2, 40, "Nákup známek")
+        Using F = Open(New FrmSeznam_PrijmoveDoklady)
+            Dim Seznam = Ucely(Find(Of UltraGrid)(F, "Grd"))
+            Assert.Contains("Tržba hotově", Seznam)
+            Assert.DoesNotContain("Nákup známek", Seznam)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VydajoveDoklady_ListsTheExpenseVouchers()
+        Voucher(1, 150, "Tržba hotově")
+        Voucher(2, 40, "Nákup známek")
+        Using F = Open(New FrmSeznam_VydajoveDoklady)
+            Dim Seznam = Ucely(Find(Of UltraGrid)(F, "Grd"))
+            Assert.Contains("Nákup známek", Seznam)
+            Assert.DoesNotContain("Tržba hotově", Seznam)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PokladniKniha_ListsIncomeAndExpenseWithTheBalance()
+        Voucher(9, 1000, "Počáteční stav", New Date(Den.Year, 1, 1))
+        Voucher(1, 150, "Tržba hotově")
+        Voucher(2, 40, "Nákup známek")
+        Using F = Open(New FrmPokladniKniha)
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Assert.Equal({"Nákup známek", "Tržba hotově"}, Ucely(Grd).OrderBy(Function(u) u))
+            ' The balance: opening balance, plus income, less expense; the opening balance is no row.
+            Assert.Equal(Castka(1110), Find(Of Control)(F, "LblCelkem").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Pokladna_TheTillShowsTheUsersVouchersAndBalance()
+        Voucher(1, 150, "Tržba hotově")
+        Voucher(2, 40, "Nákup známek")
+        Using F = Open(New FrmPokladna)
+            Dim Seznam = Ucely(Find(Of UltraGrid)(F, "Grd"))
+            Assert.Contains("Tržba hotově", Seznam)
+            Assert.Contains("Nákup známek", Seznam)
+            Assert.Equal(Castka(110), Find(Of Control)(F, "LblCelkem").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FMKontrola_SortsTheDaysVouchersByTheirFiscalPrint()
+        Dim Tisknuto = Voucher(1, 150, "Tržba hotově")
+        Voucher(1, 70, "Tržba netisknutá")
+        Value("UPDATE DOKLADY_PrijmoveDoklady SET PrintedOnFiskal=1, FiskalPrintDate=getdate() WHERE ID=@ID", Tisknuto)
+        Using F = Open(New FMControlList)
+            Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+            Dim Stav = Grd.Rows.Cast(Of UltraGridRow).ToDictionary(Function(r) CInt(r.Cells("id").Value), Function(r) Convert.ToString(r.Cells("Stav").Value))
+            Assert.Equal("Zapsáno", Stav(Tisknuto))
+            Assert.Equal(Format(150, "# ### ##0.00") & ",-", Find(Of Control)(F, "lblFMWrited").Text)
+            Assert.Equal(Format(70, "# ### ##0.00") & ",-", Find(Of Control)(F, "lblFMNotWritten").Text)
+        End Using
+    End Sub
+End Class
