@@ -76,3 +76,11 @@ SELECT UZIVATELE.ID, LTRIM(isnull(UZIVATELE.Prijmeni, '') + ' ' + isnull(UZIVATE
        UZIVATELE.Je_Uzivatel, isnull(UZIVATELE.Archivace, 0) AS Je_Archivovan, UZIVATELE.set_ID_Stredisko
 FROM UZIVATELE
 GO
+
+-- The currencies of a user's till besides those of its vouchers (FrmPokladna's currency menu).
+CREATE TABLE UZIVATELE_Pokladny (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Uzivatel int NULL,
+    ID_Mena int NULL
+)
+GO

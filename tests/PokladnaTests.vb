@@ -26,7 +26,9 @@ Public Class PokladnaTests
         For Each ID In Vouchers
             Value("DELETE FROM DOKLADY_PrijmoveDoklady WHERE ID=@ID", ID)
         Next
+        Value("DELETE FROM DOKLADY_PrijmoveDoklady WHERE ID_Druh=9 AND Ucel LIKE N'Počáteční stav %'")
         Value("DELETE FROM SYSTEM_FiskalSetting WHERE Nazev LIKE 'Kasa.%'")
+        Value("DELETE FROM UZIVATELE WHERE Prijmeni=N'Pokladní'")
     End Sub
 
 #Region "Helpers"
@@ -72,6 +74,31 @@ Public Class PokladnaTests
 
     Private Shared Function Items(c As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
         Return c.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, Items(DirectCast(i, ToolStripDropDownItem).DropDownItems), {})))
+    End Function
+
+    Private Shared Sub Kasa(Nazev As String, Hodnota As String)
+        Value("DELETE FROM SYSTEM_FiskalSetting WHERE Nazev='Kasa." & Nazev & "'; INSERT INTO SYSTEM_FiskalSetting (ComputerName, Nazev, Hodnota) VALUES ('" & Environment.MachineName & "', 'Kasa." & Nazev & "', '" & Hodnota & "')")
+    End Sub
+
+    Private Shared Function KasaHodnota(Nazev As String) As String
+        Return Convert.ToString(Value("SELECT Hodnota FROM SYSTEM_FiskalSetting WHERE Nazev='Kasa." & Nazev & "'"))
+    End Function
+
+    ''' <summary>Runs Action and closes each modal window it opens; returns their count.</summary>
+    Private Shared Function WithDialogs(Action As Action) As Integer
+        Dim Seen As New List(Of Form)
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      Dim Box = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f))
+                                      If Box Is Nothing Then Return
+                                      Seen.Add(Box)
+                                      Box.BeginInvoke(New MethodInvoker(Sub() Box.Close()))
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+        Return Seen.Count
     End Function
 #End Region
 
@@ -134,5 +161,67 @@ Public Class PokladnaTests
             Assert.Equal(Format(150, "# ### ##0.00") & ",-", Find(Of Control)(F, "lblFMWrited").Text)
             Assert.Equal(Format(70, "# ### ##0.00") & ",-", Find(Of Control)(F, "lblFMNotWritten").Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub Pokladna_ATransferLeavesTheSendersTillAndReachesTheReceivers()
+        Dim Prijemce = CInt(Value("INSERT INTO UZIVATELE (Jmeno, Prijmeni, Archivace, Je_Uzivatel, set_ID_Stredisko) VALUES (N'Eva', N'Pokladní', 0, 1, 1); SELECT SCOPE_IDENTITY()"))
+        Voucher(1, 500, "Tržba hotově")
+        Voucher(4, 200, "Převod Evě", IDUzivatel2:=Prijemce)
+        Using F = Open(New FrmPokladna)
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Dim Prevod = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) Convert.ToString(r.Cells("Ucel").Value) = "Převod Evě")
+            Assert.Equal(200.0, CDbl(Prevod.Cells("Castka_Vydaj").Value))
+            Assert.Equal(Castka(300), Find(Of Control)(F, "LblCelkem").Text)
+        End Using
+        ' The receiver's own till holds the transfer as income.
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(Prijemce, 1, -1, "Eva", "", False, "eva", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Using F = Open(New FrmPokladna)
+            Dim Prevod = Find(Of UltraGrid)(F, "Grd").Rows.Cast(Of UltraGridRow).Single(Function(r) Convert.ToString(r.Cells("Ucel").Value) = "Převod Evě")
+            Assert.Equal(200.0, CDbl(Prevod.Cells("Castka_Prijem").Value))
+            Assert.Equal(Castka(200), Find(Of Control)(F, "LblCelkem").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Pokladna_TheCashDrawerIsLockedByOneUserAtATime()
+        Kasa("PouzivatPokladniSystem", "1")
+        Kasa("InterfaceType", "1")
+        Using F = Open(New FrmPokladna)
+            Assert.False(Tool(F, "Odblokovat kasu").Available)
+            Tool(F, "Blokovat kasu").PerformClick()
+            Assert.Equal("1", KasaHodnota("Zamek"))
+            Assert.True(Tool(F, "Odblokovat kasu").Available)
+            Tool(F, "Otevřít pokladnu").PerformClick()
+            Assert.NotEqual("", KasaHodnota("Otevreno"))
+            Tool(F, "Odblokovat kasu").PerformClick()
+            Assert.Equal("", KasaHodnota("Zamek"))
+            ' Locked by someone else: the lock is refused with a message and stays theirs.
+            Kasa("Zamek", "99")
+            Assert.Equal(1, WithDialogs(Sub() Tool(F, "Blokovat kasu").PerformClick()))
+            Assert.Equal("99", KasaHodnota("Zamek"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PokladniKniha_CarriesLastYearsBalanceIntoThisYearsOpeningBalance()
+        Dim Rok = Den.Year
+        Voucher(1, 500, "Tržba loni", New Date(Rok - 1, 6, 1))
+        Voucher(2, 120, "Výdej loni", New Date(Rok - 1, 7, 1))
+        For Pokus = 1 To 2
+            Using F = Open(New frmPrevodPS(Rok - 1, Rok))
+                ' NButton is a label: a click is its OnClick.
+                Dim Start = Find(Of Control)(F, "btnStart")
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Start, {EventArgs.Empty})
+                Dim Konec = Now.AddSeconds(30)
+                While Not Find(Of Control)(F, "btnStart").Enabled AndAlso Now < Konec
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+            End Using
+        Next
+        ' Run twice, the opening balance is written once.
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM DOKLADY_PrijmoveDoklady WHERE ID_Druh=9 AND ID_Uzivatel=1 AND year(Datum)=@ID", Rok)))
+        Assert.Equal(380.0, CDbl(Value("SELECT Castka FROM DOKLADY_PrijmoveDoklady WHERE ID_Druh=9 AND ID_Uzivatel=1 AND year(Datum)=@ID", Rok)))
     End Sub
 End Class

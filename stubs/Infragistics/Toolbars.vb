@@ -267,7 +267,10 @@ Namespace Infragistics.Win.UltraWinToolbars
         ''' <summary>Key and the key of its option set (empty: none).</summary>
         Public Sub New(key As String, optionSetKey As String)
             MyBase.New(key)
+            PendingSetKey = optionSetKey
         End Sub
+        ''' <summary>The option set's key given before the tool had a manager; Adopt joins the set.</summary>
+        Friend PendingSetKey As String
         Private _checked As Boolean
         Private _set As OptionSet
         Public Property MenuDisplayStyle As StateButtonMenuDisplayStyle
@@ -286,7 +289,7 @@ Namespace Infragistics.Win.UltraWinToolbars
                 Return If(OptionSet Is Nothing, Nothing, OptionSet.Key)
             End Get
             Set(value As String)
-                If Manager IsNot Nothing AndAlso value IsNot Nothing AndAlso Manager.OptionSets.Exists(value) Then OptionSet = Manager.OptionSets(value)
+                If Manager IsNot Nothing AndAlso value IsNot Nothing AndAlso Manager.OptionSets.Exists(value) Then OptionSet = Manager.OptionSets(value) Else PendingSetKey = value
             End Set
         End Property
         ''' <summary>Shared by all instances of the key; checking one tool of an option set unchecks the others.</summary>
@@ -829,6 +832,8 @@ Namespace Infragistics.Win.UltraWinToolbars
 
         Friend Sub Adopt(t As ToolBase)
             t.Manager = Me
+            Dim s = TryCast(t, StateButtonTool)
+            If s IsNot Nothing AndAlso s.OptionSet Is Nothing AndAlso Not String.IsNullOrEmpty(s.PendingSetKey) AndAlso OptionSets.Exists(s.PendingSetKey) Then s.OptionSet = OptionSets(s.PendingSetKey)
             Dim p = TryCast(t, PopupMenuTool)
             If p IsNot Nothing Then
                 For Each c In p.Tools
