@@ -903,6 +903,9 @@ Public Class IFormMainBar
         Ytd = 21
         markYear = 21
         Monthly = CurrentMonth
+        ThisMonthStart = CurrentMonth
+        ' Denni prehledy (kontrola fiskalniho modulu) zacinaji dnesnim dnem.
+        [Next] = LastDay
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

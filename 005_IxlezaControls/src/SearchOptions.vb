@@ -31,13 +31,13 @@ Public Enum SearchOptions
     ''' StartWith.
     ''' </summary>
     StartsFrom = StartWith
+    None = StartWith
     InHeader = StartWith
     DateRange = StartWith
     OptionsToolsFilter = StartWith
     ACTUAL = StartWith
     ' Names the parts' designers store for their default search mode (StartWith, the first).
     [Default] = StartWith
-    None = StartWith
     [Nothing] = StartWith
     Empty = StartWith
     Normal = StartWith

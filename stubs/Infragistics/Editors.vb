@@ -169,6 +169,7 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' <summary>Number editor: Value is the parsed number (Nothing when empty).</summary>
     Public Class UltraNumericEditor
         Inherits UltraTextEditor
+        Public Property ButtonAppearance As New Appearance
         Public Property NumericType As NumericType = NumericType.Integer
         Public Property FormatString As String = ""
         Public Property MaskInput As String = ""
@@ -372,6 +373,16 @@ Namespace Infragistics.Win.UltraWinEditors
                     BackColor = value
                 Catch ex As ArgumentException
                 End Try
+            End Set
+        End Property
+        ''' <summary>A transparent colour, which the combo box cannot show, leaves the control's own.</summary>
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If value.A < 255 Then Return
+                MyBase.BackColor = value
             End Set
         End Property
         Private _app As AppearanceHolder

@@ -25,5 +25,9 @@ Public Enum AttachDocType
     Partner = 10
     ''' <summary>Obrazky osoby partnera (frmKartaOsoby).</summary>
     cnt_dctPartner_KartaOsoby = 11
+    ''' <summary>Pokladni doklad (prijmovy i vydajovy; jejich seznamy ctou prilohy typu 7).</summary>
+    Prijmovy_pokladní_dokald = 7
+    PrijmovyDoklad = 7
+    VydajovyPokladni_doklad = 7
 End Enum
 End Namespace
