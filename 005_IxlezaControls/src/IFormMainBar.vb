@@ -882,6 +882,8 @@ Public Class IFormMainBar
         ThisWeek = LastWeek
         StartMonth = CurrentMonth
         CurrentYear = ThisYear
+        ' Vsechny zaznamy: editory data se nenastavuji.
+        VsechnyZaznamy = 0
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

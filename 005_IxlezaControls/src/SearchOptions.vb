@@ -26,6 +26,7 @@ Public Enum SearchOptions
     ''' Full-text search: the stored value contains the entered value (the same as Contains)
     ''' </summary>
     Fulltext = Contains
+    FulltextSearch = Contains
     ''' <summary>
     ''' Names that designers of other versions of the bar write; they search as the bar's default,
     ''' StartWith.

@@ -30,7 +30,7 @@ Partial Public Class ctlStructure
 
 #Region "Subs"
 
-    Private Sub InitControl()
+    Private Shadows Sub InitControl()
 
         ' Loaded stays False while the tree is being filled.
         Loaded = False

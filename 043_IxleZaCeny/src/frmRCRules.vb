@@ -8,7 +8,6 @@ Imports Infragistics.Win.UltraWinListView
 Imports Ixleza.Controls
 Imports Core.NETCore
 Imports Core.NETCore.UI
-Imports Core.Shared
 
 Public Class frmRCRules
     Inherits Ixleza.Controls.IForm

@@ -92,9 +92,11 @@ Namespace Infragistics.Win.UltraWinTree
     End Enum
     Public Enum Scrollbar
         [Default] = 0 : Show : ShowIfNeeded : Hide
+        Both
     End Enum
     Public Enum UpdateMode
         [Default] = 0 : OnUpdate : OnCellChange : OnCellChangeOrLostFocus
+        OnActiveNodeChange
     End Enum
 End Namespace
 

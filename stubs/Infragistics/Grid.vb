@@ -118,6 +118,10 @@ Namespace Infragistics.Win.UltraWinGrid
 #Region "Layout"
     ''' <summary>Settings for all bands, kept and applied to the DataGridView where it has a like member.</summary>
     Public Class UltraGridOverride
+        Public Property FixedRowStyle As FixedRowStyle
+        Public Property FixedRowSortOrder As FixedRowSortOrder
+        Public Property FixedRowIndicator As FixedRowIndicator
+        Public Property FixedRowAppearance As New Appearance
         Public Property AllowAddNew As AllowAddNew
         Public Property AllowColMoving As AllowColMoving
         Public Property AllowColSwapping As AllowColSwapping
@@ -894,6 +898,8 @@ Namespace Infragistics.Win.UltraWinGrid
 
     ''' <summary>A row of the grid, kept for one DataGridView row.</summary>
     Public Class UltraGridRow
+        Public Property AllowFixing As DefaultableBoolean
+        Public Property Fixed As Boolean
         ''' <summary>Whether the row hides its preview (description) area.</summary>
         Public Property AutoPreviewHidden As Boolean = True
         Friend ReadOnly Grid As UltraGrid

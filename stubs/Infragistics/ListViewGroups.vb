@@ -15,6 +15,12 @@ Namespace Infragistics.Win.UltraWinListView
                 Return Shown.Name
             End Get
         End Property
+        ' The list's items in this group.
+        Public ReadOnly Property Items As List(Of UltraListViewItem)
+            Get
+                Return Shown.Items.OfType(Of UltraListViewItem).ToList
+            End Get
+        End Property
     End Class
 
     ''' <summary>The list's groups by key; each is also a group of the underlying ListView.</summary>
@@ -104,5 +110,13 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property NodeSpacingBefore As Integer
         Public Property ReserveImageSpace As DefaultableBoolean
         Public Property SelectionType As SelectType
+        Public Property AllowAutoDragExpand As AllowAutoDragExpand
+        Public Property AllowCopy As DefaultableBoolean
+        Public Property AllowCut As DefaultableBoolean
+        Public Property AllowDelete As DefaultableBoolean
+        Public Property AllowPaste As DefaultableBoolean
+        Public Property CellClickAction As CellClickAction
+        Public Property Multiline As DefaultableBoolean
+        Public Property ShowEditorButtons As ShowEditorButtons
     End Class
 End Namespace

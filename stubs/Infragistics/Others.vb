@@ -162,6 +162,7 @@ Namespace Infragistics.Win.UltraWinTree
         Inherits TreeNode
         Public Sub New()
             Nodes = New TreeNodesCollection(MyBase.Nodes)
+            Cells = New UltraTreeNodeCellsCollection(Me)
         End Sub
         Public Sub New(key As String)
             Me.New()
@@ -182,7 +183,13 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows ReadOnly Property Nodes As TreeNodesCollection
         Public ReadOnly Property Override As New NodeOverride
         Public ReadOnly Property LeftImages As New List(Of Object)
-        Public ReadOnly Property Cells As New Dictionary(Of String, Object)
+        Public ReadOnly Property Cells As UltraTreeNodeCellsCollection
+        Public Sub SetCellValue(column As UltraTreeNodeColumn, value As Object)
+            Cells(column).Value = value
+        End Sub
+        Public Function GetCellValue(column As UltraTreeNodeColumn) As Object
+            Return Cells(column).Value
+        End Function
         Public Property DataKey As Object
         Public Property Visible As Boolean = True
         Public Property Enabled As Boolean = True
@@ -340,6 +347,15 @@ Namespace Infragistics.Win.UltraWinTree
     End Class
 
     Public Class UltraTreeNodeColumn
+        Public Property AllowCellEdit As AllowCellEdit
+        Public Property AllowMoving As Object
+        Public Property AutoSizeMode As ColumnAutoSizeMode
+        Public Property ButtonDisplayStyle As ButtonDisplayStyle
+        Public Property CellAppearance As New Appearance
+        Public Property HeaderAppearance As New Appearance
+        Public Property EditorComponent As Object
+        Public Property Format As String
+        Public ReadOnly Property LayoutInfo As New UltraTreeNodeColumnLayoutInfo
         Public Property Key As String = ""
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
@@ -380,10 +396,16 @@ Namespace Infragistics.Win.UltraWinTree
     Public Class UltraTreeColumnSet
         Public Property Key As String = ""
         Public ReadOnly Property Columns As New TreeColumnsCollection
+        Public Property BorderStyleCell As UIElementBorderStyle
     End Class
     Public Class UltraTreeColumnSettings
         Public Property RootColumnSet As New UltraTreeColumnSet
         Public Property AutoFitColumns As Integer
+        Public Property ActiveCellAppearance As New Appearance
+        Public Property CellAppearance As New Appearance
+        Public Property BorderStyleCell As UIElementBorderStyle
+        Public Property CellWrapText As DefaultableBoolean
+        Public Property HeaderStyle As Object
     End Class
     Public Class UltraTreeNodeColumnHeaderUIElement
         Inherits UIElement
@@ -422,6 +444,10 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows Event BeforeExpand As EventHandler(Of CancelableNodeEventArgs)
         Public Shadows Event AfterLabelEdit As EventHandler(Of NodeEventArgs)
         Public Shadows Event AfterExpand As EventHandler(Of NodeEventArgs)
+        Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
+        Friend Sub OnCellValueChanged(e As CellValueChangedEventArgs)
+            RaiseEvent CellValueChanged(Me, e)
+        End Sub
         Protected Overrides Sub OnAfterExpand(e As TreeViewEventArgs)
             MyBase.OnAfterExpand(e)
             RaiseEvent AfterExpand(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
@@ -548,12 +574,18 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property SubItemAppearance As New Appearance
     End Class
     Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
+        Public Property AllowSorting As DefaultableBoolean
         Public Property ItemAppearance As New Appearance
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
         Public Sub New()
         End Sub
         Public Property VisibleInDetailsView As DefaultableBoolean
+        Public Property AllowSorting As DefaultableBoolean
+        Public Property ShowSortIndicators As DefaultableBoolean
+        Public Property NullText As String
+        Public Property ValueList As Object
+        Public Property EditorComponent As Object
         Public Sub New(key As String)
             Me.Key = key
             Me.Text = key
@@ -774,6 +806,7 @@ Namespace Infragistics.Win.UltraWinListView
     End Class
     Public Class ItemSettings
         Public Property HideSelection As Boolean
+        Public Property AllowEdit As DefaultableBoolean
         Public Property SelectionType As SelectionType
         Public Property HotTracking As Boolean
         Public Property Appearance As New Appearance

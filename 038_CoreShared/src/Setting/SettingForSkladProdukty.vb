@@ -205,6 +205,7 @@ Public Class SettingForSkladProdukty
     Public Enum OchranaMinMarzeSkupiny
         ProtiNCDodavatele = 1
         ProtiNCSkupiny = 2
+        Dodavatel = 1
     End Enum
     Public Shared Property OchranaMinimalniMarzeSkupiny As OchranaMinMarzeSkupiny
         Get

@@ -4,5 +4,14 @@ Namespace NETCore.Produkty
 ''' </summary>
 Public Class Produkt
     Inherits Core.[Shared].NETCore.Produkty.Produkt
+    Private Shared iInterface As IxlezaInterface_Produkt = Nothing
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Produkt)
+        iInterface = Value
+    End Sub
+    Public Shared ReadOnly Property GetNew As IxlezaInterface_Produkt
+        Get
+            Return iInterface
+        End Get
+    End Property
 End Class
 End Namespace

@@ -3,6 +3,8 @@ Public Enum RefferencePriceLevel
   SystemDefault = 0
   BaseLevel = 1
   Price2 = 2
+  GroupLevel1 = 1
+  GroupLevel2 = 2
 End Enum
 
 ''' <summary>
@@ -13,6 +15,11 @@ Public Enum TypSlevy
 
   _Standardni = 0
   _PomerMOCMarze = 1
+  Rabaty = 0
+  Rabat = 0
+  Cena = 1
+  PomerRabat = 1
+  PomerYM = 2
 End Enum
 
 Public Enum PriceLevelOption

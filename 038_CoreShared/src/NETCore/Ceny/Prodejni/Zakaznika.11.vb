@@ -241,6 +241,8 @@ Namespace NETCore.Ceny.Prodejni
             SlevaProdavanehoProduktu = 1
 
             SlevaRidicihoProduktu = 2
+            Ne = 1
+            Ano = 2
         End Enum
 
         Public Enum StanoveniDodatecneSlevy
@@ -248,6 +250,8 @@ Namespace NETCore.Ceny.Prodejni
             SlevaProdavanehoProduktu = 1
 
             SlevaRidicihoProduktu = 2
+            Ne = 1
+            Ano = 2
         End Enum
     End Class
 

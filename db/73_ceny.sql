@@ -1,0 +1,93 @@
+-- Price lists and price changes (043 IxleZaCeny: PriceMgm frmPriceManager, cenpreh frmStat_Rozdily_NC_SC)
+-- and the tables 038's price engine (Core.Shared.NETCore.Ceny.Prodejni.Zakaznika) reads.
+
+-- Price levels (ID_Hladina) with their base discount.
+CREATE TABLE GLOBAL_CenoveHladiny (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    Rabat_Procenta float NULL
+)
+GO
+
+-- Price areas (regional price lists, ID_Area; -1/NULL is the base price list).
+CREATE TABLE GLOBAL_CenoveOblasti (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL
+)
+GO
+
+-- Selling prices of a product per price level and area (ID_Hladina 0: counter price, MOC).
+CREATE TABLE SKLAD_Produkty_Ceny (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Produkt int NULL,
+    ID_Hladina int NULL,
+    ID_Area int NULL,
+    Cena_Prodejni float NULL,
+    Zmena_Datum datetime NULL
+)
+GO
+
+-- A supplier's (or, with ID_Kontakt -1, the global) discounts per price level and stock level
+-- (ID_Skupina_Typ: -1 whole structure, 1 group, 2 subgroup, 3 assortment).
+CREATE TABLE SYSTEM_Kontakty_Ceny (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    ID_Hladina int NULL,
+    ID_Skupina int NULL,
+    ID_Skupina_Typ int NULL,
+    ID_Area int NULL,
+    Rabat_Procenta float NULL,
+    Rabat_Procenta_Min float NULL,
+    Rabat_Eshop float NULL,
+    Marze_Procenta float NULL,
+    Marze_Procenta_Min float NULL,
+    ValidTo datetime NULL
+)
+GO
+
+-- A supplier's margins per stock level and area.
+CREATE TABLE SYSTEM_Kontakty_Ceny_Marze (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    ID_Skupina int NULL,
+    ID_Skupina_Typ int NULL,
+    ID_Area int NULL,
+    Marze_Procenta float NULL,
+    Marze_Procenta_Min float NULL,
+    Marze_Procenta_Max float NULL,
+    EndPriceCharge float NULL,
+    TypSlevy int NULL
+)
+GO
+
+-- Reference price rules (RuleMode 1 first price, 2 average; RuleContent the rule's items in XML).
+CREATE TABLE SKLAD_Produkty_Cena_RCRules (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    RuleName nvarchar(100) NULL,
+    RuleContent nvarchar(max) NULL,
+    RuleMode int NULL,
+    RulePercent float NULL
+)
+GO
+
+ALTER TABLE SYSTEM_Kontakty ADD
+    Price_GlobalPricing int NULL,
+    TvorbaCen_DeditSlevy_Zakladni int NULL,
+    TvorbaCen_DeditSlevy int NULL,
+    TvorbaCen_Podle int NULL,
+    ID_RidiciDodavatel int NULL
+GO
+
+ALTER TABLE SKLAD_Karty ADD FIFO_Cena float NULL
+GO
+
+ALTER TABLE SKLAD_CIS_ProduktoveSkupiny ADD IDRCRule int NULL, IDRCRule2 int NULL, UseRC int NULL
+GO
+
+ALTER TABLE SKLAD_CIS_Sortimenty ADD IDRCRule int NULL, IDRCRule2 int NULL, UseRC int NULL
+GO
+
+INSERT INTO GLOBAL_CenoveHladiny (Nazev, Rabat_Procenta) VALUES (N'Maloobchod', 0)
+GO
+INSERT INTO GLOBAL_CenoveHladiny (Nazev, Rabat_Procenta) VALUES (N'Velkoobchod', 10)
+GO

@@ -1,0 +1,17 @@
+' Stand-in for Infragistics.Win.UltraWinGrid's fixed rows (rows kept at the top of the grid) and its
+' view style enumeration, written from what the project's files call. The settings are kept;
+' rows stay in their data order.
+Namespace Infragistics.Win.UltraWinGrid
+    Public Enum ViewStyle
+        MultiBand = 0 : SingleBand
+    End Enum
+    Public Enum FixedRowStyle
+        [Default] = 0 : Top : Bottom
+    End Enum
+    Public Enum FixedRowSortOrder
+        [Default] = 0 : Sorted : FixOrder
+    End Enum
+    Public Enum FixedRowIndicator
+        [Default] = 0 : None : Button
+    End Enum
+End Namespace

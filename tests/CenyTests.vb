@@ -1,0 +1,107 @@
+Imports System.Windows.Forms
+Imports Infragistics.Win.UltraWinGrid
+Imports Infragistics.Win.UltraWinTree
+
+''' <summary>
+''' Price lists (043 IxleZaCeny) on the SQL Server stand-in: PriceMgm (frmPriceManager) sets a
+''' discount of a price level, cenpreh (frmStat_Rozdily_NC_SC) lists the stock cards whose FIFO cost is
+''' above the list purchase price and proposes their counter price from the supplier's margin.
+''' </summary>
+<Collection("Start")>
+Public Class CenyTests
+    Implements IDisposable
+
+    Private ReadOnly Dodavatel As Integer
+    Private ReadOnly Skupina As Integer
+    Private ReadOnly Produkt As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        Dodavatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel_Zkratka, JeDodavatel_Zbozi) VALUES (N'Ceny Test s.r.o.', N'CT', 1); SELECT SCOPE_IDENTITY()"))
+        Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, TecDoc_BrandName) VALUES (1, N'CT-100', N'CTBRAND'); SELECT SCOPE_IDENTITY()"))
+        Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, Cena_Nakupni, ID_Dodavatel) VALUES (2, @ID, N'CT-100', 100, " & Dodavatel & "); SELECT SCOPE_IDENTITY()", Skupina))
+        Value("INSERT INTO SKLAD_Karty (ID_Produkt, ID_Sklad, MJ_FIFO, FIFO_Cena) VALUES (@ID, (SELECT min(ID) FROM PROVOZOVNY_CIS_Sklady), 2, 120)", Produkt)
+        Value("INSERT INTO SKLAD_Produkty_Ceny (ID_Produkt, ID_Hladina, Cena_Prodejni) VALUES (@ID, 0, 150)", Produkt)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE SKLAD_Karty WHERE ID_Produkt=@ID; DELETE SKLAD_Produkty_Ceny WHERE ID_Produkt=@ID", Produkt)
+        Value("DELETE SKLAD_Produkty WHERE ID=@ID OR ID_Parent=@ID", Skupina)
+        Value("DELETE SYSTEM_Kontakty_Ceny WHERE ID_Kontakt IN (-1, @ID); DELETE SYSTEM_Kontakty_Ceny_Marze WHERE ID_Kontakt=@ID; DELETE SYSTEM_Kontakty WHERE ID=@ID", Dodavatel)
+    End Sub
+
+    Private Shared Sub Edit(Cell As UltraTreeNodeCell, Text As String)
+        Cell.EnterEditMode()
+        Cell.Editor.Text = Text
+        Cell.ExitEditMode()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Hladina(Slevy As UltraTree, Nazev As String) As UltraTreeNode
+        For Each n As UltraTreeNode In Slevy.Nodes
+            If n.Cells("Nazev").Value & "" = Nazev Then Return n
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub PriceMgm_DiscountOfAPriceLevelIsSavedAndEmptiedAgain()
+        Using F As New IxleZa.Ceny.frmPriceManager
+            F.Show()
+            Application.DoEvents()
+            Dim Tree = Find(Of UltraTree)(F.CtlStructure1, "treeStructure")
+            ' The global node (all groups, ID -1) opens its discounts per price level.
+            Tree.SelectedNode = Tree.Nodes(0)
+            Application.DoEvents()
+            Dim Slevy = Find(Of UltraTree)(F.CtlStructure1.CtlSlevy1, "treeStructure")
+            Dim Velko = Hladina(Slevy, "Velkoobchod")
+            Assert.Equal(10.0, CDbl(Velko.Cells("RabatOrig").Value))
+            Edit(Velko.Cells("Rabat"), "15")
+            Dim IDHladina = CInt(Val(Velko.Key))
+            Assert.Equal(15.0, CDbl(Value("SELECT Rabat_Procenta FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=-1 AND ID_Skupina_Typ=-1 AND ID_Hladina=@ID", IDHladina)))
+            ' Emptying both values removes the level's row.
+            Edit(Hladina(Slevy, "Velkoobchod").Cells("Rabat"), "")
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=-1 AND ID_Hladina=@ID", IDHladina)))
+        End Using
+    End Sub
+
+    Private Shared Sub Click(F As Control, Caption As String)
+        Dim Items As New List(Of ToolStripItem)
+        Dim Walk As Action(Of ToolStripItemCollection) = Sub(col)
+                                                              For Each i As ToolStripItem In col
+                                                                  Items.Add(i)
+                                                                  If TypeOf i Is ToolStripDropDownItem Then Walk(CType(i, ToolStripDropDownItem).DropDownItems)
+                                                              Next
+                                                          End Sub
+        Dim Stack As New Stack(Of Control)({F})
+        While Stack.Count > 0
+            Dim c = Stack.Pop
+            If TypeOf c Is ToolStrip Then Walk(CType(c, ToolStrip).Items)
+            For Each ch As Control In c.Controls
+                Stack.Push(ch)
+            Next
+        End While
+        Items.First(Function(i) i.Text = Caption).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub Cenpreh_ListsCardsDearerThanTheListPriceWithTheirMargins()
+        Using F As New IxleZa.Ceny.frmStat_Rozdily_NC_SC
+            F.Show()
+            Application.DoEvents()
+            Click(F, "Aktualizovat")
+            Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+            Dim Row = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("IDProdukt").Value) = Produkt)
+            Assert.Equal(20.0, CDbl(Row.Cells("Rozdil").Value), 2)
+            Assert.Equal(50.0, CDbl(Row.Cells("MarzeCenik").Value), 2)
+            Assert.Equal(25.0, CDbl(Row.Cells("MarzeSklad").Value), 2)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CounterPriceIsProposedFromTheSuppliersMargin()
+        Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (@ID, -1, -1, 30)", Dodavatel)
+        Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutPultovouCenuProduktu(Produkt, 1, -1)
+        Assert.Equal(130.0, CDbl(Value("SELECT Cena_Prodejni FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND ID_Produkt=@ID", Produkt)))
+    End Sub
+End Class
