@@ -26,7 +26,7 @@ Public Class CenyTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Value("DELETE SKLAD_Karty WHERE ID_Produkt=@ID; DELETE SKLAD_Produkty_Ceny WHERE ID_Produkt=@ID", Produkt)
         Value("DELETE SKLAD_Produkty WHERE ID=@ID OR ID_Parent=@ID", Skupina)
-        Value("DELETE SYSTEM_Kontakty_Ceny WHERE ID_Kontakt IN (-1, @ID); DELETE SYSTEM_Kontakty_Ceny_Marze WHERE ID_Kontakt=@ID; DELETE SYSTEM_Kontakty WHERE ID=@ID", Dodavatel)
+        Value("DELETE SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=@ID; DELETE SYSTEM_Kontakty_Ceny_Marze WHERE ID_Kontakt=@ID; DELETE SYSTEM_Kontakty WHERE ID=@ID", Dodavatel)
     End Sub
 
     Private Shared Sub Edit(Cell As UltraTreeNodeCell, Text As String)
@@ -48,19 +48,24 @@ Public Class CenyTests
         Using F As New IxleZa.Ceny.frmPriceManager
             F.Show()
             Application.DoEvents()
-            Dim Tree = Find(Of UltraTree)(F.CtlStructure1, "treeStructure")
-            ' The global node (all groups, ID -1) opens its discounts per price level.
+            Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
+            ' The supplier is picked in the suppliers' list.
+            Dim Dodavatele = Find(Of UltraGrid)(Struktura, "Grd")
+            Dodavatele.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = Dodavatel).Selected = True
+            Application.DoEvents()
+            Dim Slevy = Find(Of UltraTree)(Find(Of IxleZa.Ceny.ctlSlevy)(Struktura, "CtlSlevy1"), "treeStructure")
+            Dim Tree = Struktura.Controls.Find("treeStructure", True).OfType(Of UltraTree).First(Function(c) c IsNot Slevy)
+            ' The supplier's whole structure (node -1) opens its discounts per price level.
             Tree.SelectedNode = Tree.Nodes(0)
             Application.DoEvents()
-            Dim Slevy = Find(Of UltraTree)(F.CtlStructure1.CtlSlevy1, "treeStructure")
             Dim Velko = Hladina(Slevy, "Velkoobchod")
             Assert.Equal(10.0, CDbl(Velko.Cells("RabatOrig").Value))
             Edit(Velko.Cells("Rabat"), "15")
             Dim IDHladina = CInt(Val(Velko.Key))
-            Assert.Equal(15.0, CDbl(Value("SELECT Rabat_Procenta FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=-1 AND ID_Skupina_Typ=-1 AND ID_Hladina=@ID", IDHladina)))
+            Assert.Equal(15.0, CDbl(Value("SELECT Rabat_Procenta FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=" & Dodavatel & " AND ID_Skupina=-1 AND ID_Skupina_Typ=-1 AND ID_Hladina=@ID", IDHladina)))
             ' Emptying both values removes the level's row.
             Edit(Hladina(Slevy, "Velkoobchod").Cells("Rabat"), "")
-            Assert.Equal(0, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=-1 AND ID_Hladina=@ID", IDHladina)))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=" & Dodavatel & " AND ID_Hladina=@ID", IDHladina)))
         End Using
     End Sub
 

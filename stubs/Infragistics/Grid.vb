@@ -349,7 +349,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property ViewStyleBand As ViewStyleBand
         Public Property CaptionVisible As DefaultableBoolean
         Public Property CaptionAppearance As New Appearance
-        Public Property EmptyRowSettings As Object
+        Public Property EmptyRowSettings As New EmptyRowSettings
         Public Property LoadStyle As Integer
         Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType)
             Grid.AutoResizeColumns(If(includeHeader, DataGridViewAutoSizeColumnsMode.AllCells, DataGridViewAutoSizeColumnsMode.DisplayedCellsExceptHeader))
@@ -1584,6 +1584,9 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>Matches the band's columns with the shown columns and raises the layout and row events.</summary>
         Private Sub Bind()
             If MyBase.DataSource Is Nothing Then Return
+            ' A source with no columns yet (an UltraDataSource whose designer adds them later) has
+            ' nothing to lay out.
+            If Columns.Count = 0 Then Return
             _rowMap.Clear()
             Dim band = DisplayLayout.Bands.EnsureRoot(If(MyBase.DataMember <> "", MyBase.DataMember, "Band 0"))
             band.Bound = True
