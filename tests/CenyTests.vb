@@ -69,6 +69,33 @@ Public Class CenyTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PriceMgm_GroupMarginsFollowThePriceArea()
+        Dim Skup = CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev) VALUES (1, -1, N'Filtry CT'); SELECT SCOPE_IDENTITY()"))
+        Dim Oblast = CInt(Value("INSERT INTO GLOBAL_CenoveOblasti (Nazev) VALUES (N'Slovensko CT'); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (" & Dodavatel & ", @ID, 1, 25)", Skup)
+            Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta, ID_Area) VALUES (" & Dodavatel & ", @ID, 1, 40, " & Oblast & ")", Skup)
+            Using F As New IxleZa.Ceny.frmPriceManager
+                F.Show()
+                Application.DoEvents()
+                Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
+                Find(Of UltraGrid)(Struktura, "Grd").Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = Dodavatel).Selected = True
+                Application.DoEvents()
+                Dim Slevy = Find(Of UltraTree)(Find(Of IxleZa.Ceny.ctlSlevy)(Struktura, "CtlSlevy1"), "treeStructure")
+                Dim Tree = Struktura.Controls.Find("treeStructure", True).OfType(Of UltraTree).First(Function(c) c IsNot Slevy)
+                ' The base price list (no area) holds 25 %, the area's own list 40 %.
+                Assert.Equal(25.0, CDbl(Tree.GetNodeByKey(CStr(Skup)).Cells("Marze").Value))
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Struktura, "cboRegionlaniCenik").Value = Oblast
+                Application.DoEvents()
+                Assert.Equal(40.0, CDbl(Tree.GetNodeByKey(CStr(Skup)).Cells("Marze").Value))
+            End Using
+        Finally
+            Value("DELETE SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", Skup)
+            Value("DELETE GLOBAL_CenoveOblasti WHERE ID=@ID", Oblast)
+        End Try
+    End Sub
+
     Private Shared Sub Click(F As Control, Caption As String)
         Dim Items As New List(Of ToolStripItem)
         Dim Walk As Action(Of ToolStripItemCollection) = Sub(col)
