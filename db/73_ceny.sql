@@ -23,7 +23,37 @@ CREATE TABLE SKLAD_Produkty_Ceny (
     ID_Hladina int NULL,
     ID_Area int NULL,
     Cena_Prodejni float NULL,
+    Rabat_Procenta float NULL,
     Zmena_Datum datetime NULL
+)
+GO
+
+-- Discounts of a product per price level and area in a foreign currency (ID_Mena).
+CREATE TABLE SKLAD_Produkty_Ceny_Cizi (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Produkt int NULL,
+    ID_Mena int NULL,
+    ID_Hladina int NULL,
+    ID_Area int NULL,
+    Cena_Prodejni float NULL,
+    Rabat_Procenta float NULL
+)
+GO
+
+-- A customer's (ID_Zakaznik) discounts and margins per supplier, price level and stock level.
+CREATE TABLE SYSTEM_Kontakty_Slevy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Zakaznik int NULL,
+    ID_Dodavatel int NULL,
+    ID_Hladina int NULL,
+    ID_Skupina int NULL,
+    ID_Skupina_Typ int NULL,
+    Rabat_Procenta float NULL,
+    Rabat_Procenta_Min float NULL,
+    Rabat_Eshop float NULL,
+    Marze_Procenta float NULL,
+    Marze_Procenta_Min float NULL,
+    ValidTo datetime NULL
 )
 GO
 
@@ -79,6 +109,10 @@ ALTER TABLE SYSTEM_Kontakty ADD
 GO
 
 ALTER TABLE SKLAD_Karty ADD FIFO_Cena float NULL
+GO
+
+-- A product's group and subgroup, as 038's base discount joins them.
+ALTER TABLE SKLAD_Produkty ADD ID_Skupina int NULL, ID_Podskupina int NULL
 GO
 
 ALTER TABLE SKLAD_CIS_ProduktoveSkupiny ADD IDRCRule int NULL, IDRCRule2 int NULL, UseRC int NULL

@@ -63,9 +63,13 @@ Public Class CenyTests
             Edit(Velko.Cells("Rabat"), "15")
             Dim IDHladina = CInt(Val(Velko.Key))
             Assert.Equal(15.0, CDbl(Value("SELECT Rabat_Procenta FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=" & Dodavatel & " AND ID_Skupina=-1 AND ID_Skupina_Typ=-1 AND ID_Hladina=@ID", IDHladina)))
+            ' 038's price engine gives the supplier's product this discount at that level.
+            Assert.Equal(15.0, Core.Shared.NETCore.Ceny.Prodejni.Zakaznika.GetBaseDiscount(Produkt, Dodavatel, IDHladina, -1, -1).DiscountPercent)
             ' Emptying both values removes the level's row.
             Edit(Hladina(Slevy, "Velkoobchod").Cells("Rabat"), "")
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=" & Dodavatel & " AND ID_Hladina=@ID", IDHladina)))
+            ' Without it the level's own discount applies again.
+            Assert.Equal(10.0, Core.Shared.NETCore.Ceny.Prodejni.Zakaznika.GetBaseDiscount(Produkt, Dodavatel, IDHladina, -1, -1).DiscountPercent)
         End Using
     End Sub
 
