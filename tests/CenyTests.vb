@@ -134,10 +134,62 @@ Public Class CenyTests
         End Using
     End Sub
 
+    Private Shared Sub Dialogs(Action As Action, ParamArray Steps() As Action(Of Form))
+        Dim Done As New List(Of Form)
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Done.Count >= Steps.Length Then Return
+                                      Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Done.Contains(f))
+                                      If Dlg Is Nothing Then Return
+                                      Done.Add(Dlg)
+                                      Dim S = Steps(Done.Count - 1)
+                                      Dlg.BeginInvoke(New MethodInvoker(Sub() S(Dlg)))
+                                  End Sub
+            Tick.Start()
+            Action()
+            Application.DoEvents()
+            Tick.Stop()
+        End Using
+        Assert.Equal(Steps.Length, Done.Count)
+    End Sub
+
     <Fact>
-    Public Sub CounterPriceIsProposedFromTheSuppliersMargin()
+    Public Sub Cenpreh_RecalculationProposesTheCounterPriceFromTheSuppliersMargin()
         Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (@ID, -1, -1, 30)", Dodavatel)
-        Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutPultovouCenuProduktu(Produkt, 1, -1)
-        Assert.Equal(130.0, CDbl(Value("SELECT Cena_Prodejni FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND ID_Produkt=@ID", Produkt)))
+        Using F As New IxleZa.Ceny.frmStat_Rozdily_NC_SC
+            F.Show()
+            Application.DoEvents()
+            Click(F, "Aktualizovat")
+            Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+            Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("IDProdukt").Value) = Produkt).Selected = True
+            Application.DoEvents()
+            ' The generator asks what to do (counter prices), then whether to reload the list.
+            Dialogs(Sub() Click(F, "Přepočítat ceny"),
+                    Sub(Dlg)
+                        Find(Of CheckBox)(Dlg, "chkNavrhnoutMOC").Checked = True
+                        Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                    End Sub,
+                    Sub(Dlg) Dlg.DialogResult = DialogResult.Yes)
+            Dim Row = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("IDProdukt").Value) = Produkt)
+            Assert.Equal(130.0, CDbl(Row.Cells("CenaPult").Value))
+            Assert.Equal(30.0, CDbl(Row.Cells("MarzeCenik").Value), 2)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CounterPriceTakesTheMarginOfTheLowestLevelThatHasOne()
+        Dim Podskupina = CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, Nazev) VALUES (2, N'Olejove CT'); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("UPDATE SKLAD_Produkty SET ID_Podskupina=" & Podskupina & " WHERE ID=@ID", Skupina)
+            Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (@ID, -1, -1, 30)", Dodavatel)
+            Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (" & Dodavatel & ", @ID, 2, 20)", Podskupina)
+            Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutPultovouCenuProduktu(Produkt, 1, -1)
+            Assert.Equal(120.0, CDbl(Value("SELECT Cena_Prodejni FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND ID_Produkt=@ID", Produkt)))
+            ' Another area's price list has no margin: its counter price is not made.
+            Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutPultovouCenuProduktu(Produkt, 1, 999)
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND ID_Produkt=@ID", Produkt)))
+        Finally
+            Value("DELETE SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", Podskupina)
+        End Try
     End Sub
 End Class

@@ -5,14 +5,17 @@ Namespace NETCore.Ceny.Prodejni
 Public Class Produktove
     ''' <summary>
     ''' Navrhne pultovou cenu (MOC, hladina 0) produktu v cenove oblasti: nakupni cena produktu
-    ''' (SKLAD_Produkty.Cena_Nakupni) navysena o marzi dodavatele pro celou strukturu
-    ''' (SYSTEM_Kontakty_Ceny_Marze, ID_Skupina_Typ -1, oblast IDArea); zaokrouhleno na Zaokrouhleni
-    ''' desetinnych mist. Bez nakupni ceny nebo bez marze se cena nemeni.
+    ''' (SKLAD_Produkty.Cena_Nakupni) navysena o marzi jeho dodavatele (SYSTEM_Kontakty_Ceny_Marze v oblasti
+    ''' IDArea) nejnizsi urovne, ktera ji ma: sortiment, podskupina, skupina jeho skupiny zbozi, jinak cela
+    ''' struktura (ID_Skupina_Typ -1); zaokrouhleno na Zaokrouhleni desetinnych mist. Bez nakupni ceny
+    ''' nebo bez marze se cena nemeni.
     ''' </summary>
     Public Shared Sub NavrhnoutPultovouCenuProduktu(ByVal IDProdukt As Integer, ByVal Zaokrouhleni As Integer, ByVal IDArea As Integer)
-        Dim cmd As New SqlCommand("SELECT p.Cena_Nakupni, m.Marze_Procenta FROM SKLAD_Produkty p " &
-                                  "JOIN SYSTEM_Kontakty_Ceny_Marze m ON m.ID_Kontakt=p.ID_Dodavatel AND m.ID_Skupina_Typ=-1 AND isnull(m.ID_Area,-1)=@IDArea " &
-                                  "WHERE p.ID=@IDProdukt", Database.Connection)
+        Dim Marze = Function(Typ As String, Skupina As String) "(SELECT Marze_Procenta FROM SYSTEM_Kontakty_Ceny_Marze m WHERE m.ID_Kontakt=p.ID_Dodavatel AND m.ID_Skupina_Typ=" & Typ &
+                                                             " AND m.ID_Skupina=" & Skupina & " AND isnull(m.ID_Area,-1)=@IDArea)"
+        Dim cmd As New SqlCommand("SELECT p.Cena_Nakupni, coalesce(" & Marze("3", "s.ID_Sortiment") & ", " & Marze("2", "s.ID_Podskupina") & ", " &
+                                  Marze("1", "s.ID_Skupina") & ", " & Marze("-1", "-1") & ") as Marze_Procenta " &
+                                  "FROM SKLAD_Produkty p LEFT JOIN SKLAD_Produkty s ON s.ID=p.ID_Parent WHERE p.ID=@IDProdukt", Database.Connection)
         cmd.Parameters.AddWithValue("@IDArea", IDArea)
         cmd.Parameters.AddWithValue("@IDProdukt", IDProdukt)
         Dim dr As SqlDataReader = cmd.ExecuteReader
