@@ -100,6 +100,28 @@ Public Class CenyTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PriceMgm_APriceAreaAddedInItsEditorIsOfferedAsPriceList()
+        Try
+            Using F As New IxleZa.Ceny.frmPriceManager
+                F.Show()
+                Application.DoEvents()
+                Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
+                Dialogs(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(Struktura, "btnPriceAreas"), {EventArgs.Empty}),
+                        Sub(Dlg)
+                            CType(Find(Of DataGridView)(Dlg, "Grid").DataSource, DataTable).Rows.Add(Nothing, "Rakousko CT")
+                            Find(Of Button)(Dlg, "BtnUlozit").PerformClick()
+                        End Sub)
+                Dim Ceniky = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Struktura, "cboRegionlaniCenik")
+                Assert.Contains("Rakousko CT", Ceniky.Items.Cast(Of Infragistics.Win.ValueListItem).Select(Function(i) i.DisplayText))
+                ' The list price stays the one chosen before (the base price list).
+                Assert.Equal(-1, CInt(Ceniky.SelectedItem.DataValue))
+            End Using
+        Finally
+            Value("DELETE GLOBAL_CenoveOblasti WHERE Nazev=N'Rakousko CT'")
+        End Try
+    End Sub
+
     Private Shared Sub Click(F As Control, Caption As String)
         Dim Items As New List(Of ToolStripItem)
         Dim Walk As Action(Of ToolStripItemCollection) = Sub(col)
