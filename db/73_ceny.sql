@@ -112,7 +112,7 @@ ALTER TABLE SKLAD_Karty ADD FIFO_Cena float NULL
 GO
 
 -- A product's group and subgroup, as 038's base discount joins them.
-ALTER TABLE SKLAD_Produkty ADD ID_Skupina int NULL, ID_Podskupina int NULL
+ALTER TABLE SKLAD_Produkty ADD ID_Skupina int NULL, ID_Podskupina int NULL, ID_RCRule int NULL
 GO
 
 ALTER TABLE SKLAD_CIS_ProduktoveSkupiny ADD IDRCRule int NULL, IDRCRule2 int NULL, UseRC int NULL

@@ -43,6 +43,16 @@ Public Class CenyTests
         Return Nothing
     End Function
 
+    ' Picks the supplier in the price manager's list of suppliers (the only row selected).
+    Private Shared Sub Vybrat(Struktura As Control, ID As Integer)
+        Dim Rows = Find(Of UltraGrid)(Struktura, "Grd").Rows.Cast(Of UltraGridRow).ToList
+        For Each r In Rows.Where(Function(x) CInt(x.Cells("ID").Value) <> ID)
+            r.Selected = False
+        Next
+        Rows.Single(Function(r) CInt(r.Cells("ID").Value) = ID).Selected = True
+        Application.DoEvents()
+    End Sub
+
     <Fact>
     Public Sub PriceMgm_DiscountOfAPriceLevelIsSavedAndEmptiedAgain()
         Using F As New IxleZa.Ceny.frmPriceManager
@@ -50,9 +60,7 @@ Public Class CenyTests
             Application.DoEvents()
             Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
             ' The supplier is picked in the suppliers' list.
-            Dim Dodavatele = Find(Of UltraGrid)(Struktura, "Grd")
-            Dodavatele.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = Dodavatel).Selected = True
-            Application.DoEvents()
+            Vybrat(Struktura, Dodavatel)
             Dim Slevy = Find(Of UltraTree)(Find(Of IxleZa.Ceny.ctlSlevy)(Struktura, "CtlSlevy1"), "treeStructure")
             Dim Tree = Struktura.Controls.Find("treeStructure", True).OfType(Of UltraTree).First(Function(c) c IsNot Slevy)
             ' The supplier's whole structure (node -1) opens its discounts per price level.
@@ -84,8 +92,7 @@ Public Class CenyTests
                 F.Show()
                 Application.DoEvents()
                 Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
-                Find(Of UltraGrid)(Struktura, "Grd").Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = Dodavatel).Selected = True
-                Application.DoEvents()
+                Vybrat(Struktura, Dodavatel)
                 Dim Slevy = Find(Of UltraTree)(Find(Of IxleZa.Ceny.ctlSlevy)(Struktura, "CtlSlevy1"), "treeStructure")
                 Dim Tree = Struktura.Controls.Find("treeStructure", True).OfType(Of UltraTree).First(Function(c) c IsNot Slevy)
                 ' The base price list (no area) holds 25 %, the area's own list 40 %.
@@ -119,6 +126,38 @@ Public Class CenyTests
             End Using
         Finally
             Value("DELETE GLOBAL_CenoveOblasti WHERE Nazev=N'Rakousko CT'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PriceMgm_ReferencePriceRuleIsSavedWithItsSuppliersInOrder()
+        Try
+            Using F As New IxleZa.Ceny.frmPriceManager
+                F.Show()
+                Application.DoEvents()
+                Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
+                Dim Seznam As New List(Of String)
+                ' The rules' list opens the editor of a new rule and, once it is saved, lists it.
+                Dialogs(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(Struktura, "btnRCRules"), {EventArgs.Empty}),
+                        Sub(Dlg)
+                            Click(Dlg, "Nové")
+                            Seznam.AddRange(Find(Of Infragistics.Win.UltraWinListView.UltraListView)(Dlg, "lstDodavatele").Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).Select(Function(i) CStr(i.Value)))
+                            Dlg.Close()
+                        End Sub,
+                        Sub(Dlg)
+                            Find(Of Ixleza.Controls.ITextEditor)(Dlg, "txtNazev").Text = "Pravidlo CT"
+                            Dim Lst = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(Dlg, "lstDodavatele")
+                            Lst.Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).Single(Function(i) i.Key = CStr(Dodavatel)).CheckState = CheckState.Checked
+                            Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                        End Sub)
+                Assert.Contains("Pravidlo CT", Seznam)
+            End Using
+            Dim Obsah = CStr(Value("SELECT RuleContent FROM SKLAD_Produkty_Cena_RCRules WHERE RuleName=N'Pravidlo CT'"))
+            Dim Pravidlo As New Core.NETCore.Ceny.Nakupni.Skupinove.RefferencePriceRule("Pravidlo CT", Core.NETCore.Ceny.Nakupni.Skupinove.RefferencePriceRule.Modes.NDP, 0, Obsah)
+            Assert.Equal({Dodavatel}, Pravidlo.Rules.Select(Function(r) r.RuleID).ToArray)
+            Assert.Equal(1, Pravidlo.Rules(0).RuleIndex)
+        Finally
+            Value("DELETE SKLAD_Produkty_Cena_RCRules WHERE RuleName=N'Pravidlo CT'")
         End Try
     End Sub
 
