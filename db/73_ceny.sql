@@ -125,3 +125,7 @@ INSERT INTO GLOBAL_CenoveHladiny (Nazev, Rabat_Procenta) VALUES (N'Maloobchod', 
 GO
 INSERT INTO GLOBAL_CenoveHladiny (Nazev, Rabat_Procenta) VALUES (N'Velkoobchod', 10)
 GO
+
+-- The right that PriceMgm, cenpreh and SKLAD_PRIORITA_DODAV check.
+INSERT INTO UZIVATELE_Opravneni_Seznam (ID, Nazev, ID_Level) VALUES (227, N'Správa cenové politiky', 1)
+GO

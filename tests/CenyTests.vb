@@ -16,6 +16,9 @@ Public Class CenyTests
     Private ReadOnly Produkt As Integer
 
     Public Sub New(Fixture As StartFixture)
+        ' The seeded admin (a supervisor) is logged in; NoMainForm stands for the main window.
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 2, 1, "Admin", "", True, "admin", 0, 0, Core.Login.Enums.LoginTypes.NamePassword, Core.Login.Enums.InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
         Dodavatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel_Zkratka, JeDodavatel_Zbozi) VALUES (N'Ceny Test s.r.o.', N'CT', 1); SELECT SCOPE_IDENTITY()"))
         Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, TecDoc_BrandName) VALUES (1, N'CT-100', N'CTBRAND'); SELECT SCOPE_IDENTITY()"))
         Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, Cena_Nakupni, ID_Dodavatel) VALUES (2, @ID, N'CT-100', 100, " & Dodavatel & "); SELECT SCOPE_IDENTITY()", Skupina))
@@ -43,6 +46,15 @@ Public Class CenyTests
         Return Nothing
     End Function
 
+    ' Opens the screen as MainForm's RunModuleInternal does for PriceMgm and cenpreh: both check right 227.
+    Private Shared Function Open(Of T As Form)(Make As Func(Of T)) As T
+        Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(227))
+        Dim F = Make()
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
     ' Picks the supplier in the price manager's list of suppliers (the only row selected).
     Private Shared Sub Vybrat(Struktura As Control, ID As Integer)
         Dim Rows = Find(Of UltraGrid)(Struktura, "Grd").Rows.Cast(Of UltraGridRow).ToList
@@ -55,9 +67,7 @@ Public Class CenyTests
 
     <Fact>
     Public Sub PriceMgm_DiscountOfAPriceLevelIsSavedAndEmptiedAgain()
-        Using F As New IxleZa.Ceny.frmPriceManager
-            F.Show()
-            Application.DoEvents()
+        Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
             Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
             ' The supplier is picked in the suppliers' list.
             Vybrat(Struktura, Dodavatel)
@@ -88,9 +98,7 @@ Public Class CenyTests
         Try
             Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (" & Dodavatel & ", @ID, 1, 25)", Skup)
             Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta, ID_Area) VALUES (" & Dodavatel & ", @ID, 1, 40, " & Oblast & ")", Skup)
-            Using F As New IxleZa.Ceny.frmPriceManager
-                F.Show()
-                Application.DoEvents()
+            Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
                 Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
                 Vybrat(Struktura, Dodavatel)
                 Dim Slevy = Find(Of UltraTree)(Find(Of IxleZa.Ceny.ctlSlevy)(Struktura, "CtlSlevy1"), "treeStructure")
@@ -110,9 +118,7 @@ Public Class CenyTests
     <Fact>
     Public Sub PriceMgm_APriceAreaAddedInItsEditorIsOfferedAsPriceList()
         Try
-            Using F As New IxleZa.Ceny.frmPriceManager
-                F.Show()
-                Application.DoEvents()
+            Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
                 Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
                 Dialogs(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(Struktura, "btnPriceAreas"), {EventArgs.Empty}),
                         Sub(Dlg)
@@ -132,9 +138,7 @@ Public Class CenyTests
     <Fact>
     Public Sub PriceMgm_ReferencePriceRuleIsSavedWithItsSuppliersInOrder()
         Try
-            Using F As New IxleZa.Ceny.frmPriceManager
-                F.Show()
-                Application.DoEvents()
+            Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
                 Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
                 Dim Seznam As New List(Of String)
                 ' The rules' list opens the editor of a new rule and, once it is saved, lists it.
@@ -183,9 +187,7 @@ Public Class CenyTests
 
     <Fact>
     Public Sub Cenpreh_ListsCardsDearerThanTheListPriceWithTheirMargins()
-        Using F As New IxleZa.Ceny.frmStat_Rozdily_NC_SC
-            F.Show()
-            Application.DoEvents()
+        Using F = Open(Function() New IxleZa.Ceny.frmStat_Rozdily_NC_SC)
             Click(F, "Aktualizovat")
             Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
             Dim Row = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("IDProdukt").Value) = Produkt)
@@ -217,9 +219,7 @@ Public Class CenyTests
     <Fact>
     Public Sub Cenpreh_RecalculationProposesTheCounterPriceFromTheSuppliersMargin()
         Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (@ID, -1, -1, 30)", Dodavatel)
-        Using F As New IxleZa.Ceny.frmStat_Rozdily_NC_SC
-            F.Show()
-            Application.DoEvents()
+        Using F = Open(Function() New IxleZa.Ceny.frmStat_Rozdily_NC_SC)
             Click(F, "Aktualizovat")
             Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
             Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("IDProdukt").Value) = Produkt).Selected = True
