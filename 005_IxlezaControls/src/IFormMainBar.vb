@@ -906,6 +906,8 @@ Public Class IFormMainBar
         ThisMonthStart = CurrentMonth
         ' Denni prehledy (kontrola fiskalniho modulu) zacinaji dnesnim dnem.
         [Next] = LastDay
+        ' Vsechny zaznamy: editory data se nenastavuji.
+        VsechnyZaznamy = 0
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -95,6 +95,7 @@ Namespace Infragistics.Win.UltraWinTree
     End Enum
     Public Enum UpdateMode
         [Default] = 0 : OnUpdate : OnCellChange : OnCellChangeOrLostFocus
+        OnActiveNodeChange
     End Enum
 End Namespace
 

@@ -118,6 +118,10 @@ Namespace Infragistics.Win.UltraWinGrid
 #Region "Layout"
     ''' <summary>Settings for all bands, kept and applied to the DataGridView where it has a like member.</summary>
     Public Class UltraGridOverride
+        Public Property FixedRowStyle As FixedRowStyle
+        Public Property FixedRowSortOrder As FixedRowSortOrder
+        Public Property FixedRowIndicator As FixedRowIndicator
+        Public Property FixedRowAppearance As New Appearance
         Public Property AllowAddNew As AllowAddNew
         Public Property AllowColMoving As AllowColMoving
         Public Property AllowColSwapping As AllowColSwapping
@@ -349,7 +353,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property ViewStyleBand As ViewStyleBand
         Public Property CaptionVisible As DefaultableBoolean
         Public Property CaptionAppearance As New Appearance
-        Public Property EmptyRowSettings As Object
+        Public Property EmptyRowSettings As New EmptyRowSettings
         Public Property LoadStyle As Integer
         Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType)
             Grid.AutoResizeColumns(If(includeHeader, DataGridViewAutoSizeColumnsMode.AllCells, DataGridViewAutoSizeColumnsMode.DisplayedCellsExceptHeader))
@@ -918,6 +922,8 @@ Namespace Infragistics.Win.UltraWinGrid
 
     ''' <summary>A row of the grid, kept for one DataGridView row.</summary>
     Public Class UltraGridRow
+        Public Property AllowFixing As DefaultableBoolean
+        Public Property Fixed As Boolean
         ''' <summary>Whether the row hides its preview (description) area.</summary>
         Public Property AutoPreviewHidden As Boolean = True
         Friend ReadOnly Grid As UltraGrid
@@ -1616,6 +1622,9 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>Matches the band's columns with the shown columns and raises the layout and row events.</summary>
         Private Sub Bind()
             If MyBase.DataSource Is Nothing Then Return
+            ' A source with no columns yet (an UltraDataSource whose designer adds them later) has
+            ' nothing to lay out.
+            If Columns.Count = 0 Then Return
             _rowMap.Clear()
             Dim band = DisplayLayout.Bands.EnsureRoot(If(MyBase.DataMember <> "", MyBase.DataMember, "Band 0"))
             band.Bound = True

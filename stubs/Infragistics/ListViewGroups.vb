@@ -15,6 +15,12 @@ Namespace Infragistics.Win.UltraWinListView
                 Return Shown.Name
             End Get
         End Property
+        ' The list's items in this group.
+        Public ReadOnly Property Items As List(Of UltraListViewItem)
+            Get
+                Return Shown.Items.OfType(Of UltraListViewItem).ToList
+            End Get
+        End Property
     End Class
 
     ''' <summary>The list's groups by key; each is also a group of the underlying ListView.</summary>

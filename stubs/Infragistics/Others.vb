@@ -176,6 +176,7 @@ Namespace Infragistics.Win.UltraWinTree
         End Property
         Public Sub New()
             Nodes = New TreeNodesCollection(MyBase.Nodes)
+            Cells = New UltraTreeNodeCellsCollection(Me)
         End Sub
         Public Sub New(key As String)
             Me.New()
@@ -196,10 +197,13 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows ReadOnly Property Nodes As TreeNodesCollection
         Public ReadOnly Property Override As New NodeOverride
         Public ReadOnly Property LeftImages As New List(Of Object)
-        Public ReadOnly Property Cells As New Dictionary(Of String, Object)
+        Public ReadOnly Property Cells As UltraTreeNodeCellsCollection
         Public Sub SetCellValue(column As UltraTreeNodeColumn, value As Object)
-            Cells(column.Key) = value
+            Cells(column).Value = value
         End Sub
+        Public Function GetCellValue(column As UltraTreeNodeColumn) As Object
+            Return Cells(column).Value
+        End Function
         ''' <summary>Repaints the tree that shows the node.</summary>
         Public Sub Update()
             If TreeView IsNot Nothing Then TreeView.Invalidate()
@@ -361,20 +365,20 @@ Namespace Infragistics.Win.UltraWinTree
     End Class
 
     Public Class UltraTreeNodeColumn
+        Public Property AllowCellEdit As AllowCellEdit
+        Public Property AllowMoving As Object
+        Public Property AutoSizeMode As ColumnAutoSizeMode
+        Public Property ButtonDisplayStyle As ButtonDisplayStyle
+        Public Property CellAppearance As New Appearance
+        Public Property HeaderAppearance As New Appearance
+        Public Property EditorComponent As Object
+        Public Property Format As String
+        Public ReadOnly Property LayoutInfo As New UltraTreeNodeColumnLayoutInfo
         Public Property Key As String = ""
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
         Public Property DataType As Type
         Public Property Width As Integer
-        Public ReadOnly Property LayoutInfo As New UltraTreeNodeColumnLayoutInfo
-        ''' <summary>Cells are not edited in place here: the editor and edit settings are kept only.</summary>
-        Public Property EditorComponent As Object
-        Public Property AllowCellEdit As AllowCellEdit
-        Public Property ButtonDisplayStyle As ButtonDisplayStyle
-        Public Property CellAppearance As New Appearance
-        Public Property HeaderAppearance As New Appearance
-        Public Property Format As String = ""
-        Public Property AutoSizeMode As ColumnAutoSizeMode
     End Class
     Public Class TreeColumnsCollection
         Inherits KeyedItems(Of UltraTreeNodeColumn)
@@ -417,7 +421,9 @@ Namespace Infragistics.Win.UltraWinTree
     Public Class UltraTreeColumnSettings
         Public Property RootColumnSet As New UltraTreeColumnSet
         Public Property AutoFitColumns As Integer
+        Public Property ActiveCellAppearance As New Appearance
         Public Property CellAppearance As New Appearance
+        Public Property BorderStyleCell As UIElementBorderStyle
         Public Property CellWrapText As DefaultableBoolean
         Public Property HeaderStyle As HeaderStyle
     End Class
@@ -459,12 +465,15 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows Event AfterLabelEdit As EventHandler(Of NodeEventArgs)
         Public Shadows Event AfterCheck As EventHandler(Of NodeEventArgs)
         Public Shadows Event AfterExpand As EventHandler(Of NodeEventArgs)
-        ''' <summary>Cell events of trees with column sets: node cells are not edited in place here.</summary>
+        Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
+        Friend Sub OnCellValueChanged(e As CellValueChangedEventArgs)
+            RaiseEvent CellValueChanged(Me, e)
+        End Sub
+        ''' <summary>Cell events of trees with column sets.</summary>
         Public Event AfterNodeUpdate As EventHandler(Of NodeEventArgs)
         Public Event BeforeCellEnterEditMode As EventHandler(Of BeforeCellEnterEditModeEventArgs)
         Public Event BeforeCellExitEditMode As EventHandler(Of BeforeCellExitEditModeEventArgs)
         Public Event AfterCellExitEditMode As EventHandler(Of AfterCellExitEditModeEventArgs)
-        Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
         Protected Overrides Sub OnAfterCheck(e As TreeViewEventArgs)
             MyBase.OnAfterCheck(e)
             RaiseEvent AfterCheck(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
@@ -601,6 +610,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property SubItemAppearance As New Appearance
     End Class
     Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
+        Public Property AllowSorting As DefaultableBoolean
         Public Property ItemAppearance As New Appearance
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
@@ -609,6 +619,11 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub New()
         End Sub
         Public Property VisibleInDetailsView As DefaultableBoolean
+        Public Property AllowSorting As DefaultableBoolean
+        Public Property ShowSortIndicators As DefaultableBoolean
+        Public Property NullText As String
+        Public Property ValueList As Object
+        Public Property EditorComponent As Object
         Public Sub New(key As String)
             Me.Key = key
             Me.Text = key
@@ -837,13 +852,13 @@ Namespace Infragistics.Win.UltraWinListView
     End Class
     Public Class ItemSettings
         Public Property HideSelection As Boolean
+        Public Property AllowEdit As DefaultableBoolean
         Public Property SelectionType As SelectionType
         Public Property HotTracking As Boolean
         Public Property Appearance As New Appearance
         Public Property SelectedAppearance As New Appearance
         Public Property HotTrackingAppearance As New Appearance
         Public Property DefaultImage As Image
-        Public Property AllowEdit As DefaultableBoolean
     End Class
     Public Class ViewSettingsDetails
         Friend Owner As ListView

@@ -17,5 +17,16 @@ Public Enum UrovenSkladu
     Oddelena = 5
     ''' <summary>Bez urovne (inventura bez omezeni na skupinu).</summary>
     NEDEFINOVANO = 0
+    ' Jmena, jak je pise cast Ceny (043); Nic a Cela_skupina je cela struktura dodavatele.
+    Nic = -1
+    Skupiny = 1
+    Podskupiny = 2
+    Sortimenty = 3
+    Group_1 = 1
+    Subgroup_2 = 2
+    Subgroup_3 = 3
+    Cela_skupina = -1
+    Jedna = 1
+    Dve = 2
 End Enum
 End Namespace
