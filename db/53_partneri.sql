@@ -370,6 +370,7 @@ GO
 CREATE TABLE GLOBAL_CenoveHladiny (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Nazev nvarchar(100) NULL,
+    Rabat_Procenta float NULL,
     SlevaProcenta float NULL,
     Referencni int NULL
 )

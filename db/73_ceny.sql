@@ -1,20 +1,8 @@
 -- Price lists and price changes (043 IxleZaCeny: PriceMgm frmPriceManager, cenpreh frmStat_Rozdily_NC_SC)
 -- and the tables 038's price engine (Core.Shared.NETCore.Ceny.Prodejni.Zakaznika) reads.
 
--- Price levels (ID_Hladina) with their base discount.
-CREATE TABLE GLOBAL_CenoveHladiny (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    Nazev nvarchar(100) NULL,
-    Rabat_Procenta float NULL
-)
-GO
-
--- Price areas (regional price lists, ID_Area; -1/NULL is the base price list).
-CREATE TABLE GLOBAL_CenoveOblasti (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    Nazev nvarchar(100) NULL
-)
-GO
+-- Price levels (ID_Hladina, GLOBAL_CenoveHladiny) and price areas (regional price lists, ID_Area,
+-- GLOBAL_PriceAreas; -1/NULL is the base price list) are 53_partneri.sql's.
 
 -- Selling prices of a product per price level and area (ID_Hladina 0: counter price, MOC).
 CREATE TABLE SKLAD_Produkty_Ceny (
@@ -101,18 +89,14 @@ CREATE TABLE SKLAD_Produkty_Cena_RCRules (
 GO
 
 ALTER TABLE SYSTEM_Kontakty ADD
-    Price_GlobalPricing int NULL,
     TvorbaCen_DeditSlevy_Zakladni int NULL,
     TvorbaCen_DeditSlevy int NULL,
     TvorbaCen_Podle int NULL,
     ID_RidiciDodavatel int NULL
 GO
 
-ALTER TABLE SKLAD_Karty ADD FIFO_Cena float NULL
-GO
-
--- A product's group and subgroup, as 038's base discount joins them.
-ALTER TABLE SKLAD_Produkty ADD ID_Skupina int NULL, ID_Podskupina int NULL, ID_RCRule int NULL
+-- A product's reference-price rule (its group and subgroup are 72_inventura.sql's columns).
+ALTER TABLE SKLAD_Produkty ADD ID_RCRule int NULL
 GO
 
 ALTER TABLE SKLAD_CIS_ProduktoveSkupiny ADD IDRCRule int NULL, IDRCRule2 int NULL, UseRC int NULL

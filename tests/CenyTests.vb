@@ -94,7 +94,7 @@ Public Class CenyTests
     <Fact>
     Public Sub PriceMgm_GroupMarginsFollowThePriceArea()
         Dim Skup = CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev) VALUES (1, -1, N'Filtry CT'); SELECT SCOPE_IDENTITY()"))
-        Dim Oblast = CInt(Value("INSERT INTO GLOBAL_CenoveOblasti (Nazev) VALUES (N'Slovensko CT'); SELECT SCOPE_IDENTITY()"))
+        Dim Oblast = CInt(Value("INSERT INTO GLOBAL_PriceAreas (Nazev) VALUES (N'Slovensko CT'); SELECT SCOPE_IDENTITY()"))
         Try
             Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (" & Dodavatel & ", @ID, 1, 25)", Skup)
             Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta, ID_Area) VALUES (" & Dodavatel & ", @ID, 1, 40, " & Oblast & ")", Skup)
@@ -111,7 +111,7 @@ Public Class CenyTests
             End Using
         Finally
             Value("DELETE SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", Skup)
-            Value("DELETE GLOBAL_CenoveOblasti WHERE ID=@ID", Oblast)
+            Value("DELETE GLOBAL_PriceAreas WHERE ID=@ID", Oblast)
         End Try
     End Sub
 
@@ -131,7 +131,7 @@ Public Class CenyTests
                 Assert.Equal(-1, CInt(Ceniky.SelectedItem.DataValue))
             End Using
         Finally
-            Value("DELETE GLOBAL_CenoveOblasti WHERE Nazev=N'Rakousko CT'")
+            Value("DELETE GLOBAL_PriceAreas WHERE Nazev=N'Rakousko CT'")
         End Try
     End Sub
 
