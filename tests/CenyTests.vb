@@ -122,8 +122,13 @@ Public Class CenyTests
                 Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
                 Dialogs(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(Struktura, "btnPriceAreas"), {EventArgs.Empty}),
                         Sub(Dlg)
-                            CType(Find(Of DataGridView)(Dlg, "Grid").DataSource, DataTable).Rows.Add(Nothing, "Rakousko CT")
-                            Find(Of Button)(Dlg, "BtnUlozit").PerformClick()
+                            ' The areas' list: Nový opens the editor, then the list is closed.
+                            CType(Find(Of ToolStrip)(Dlg, "Nastroje").Items("BtnNovy"), ToolStripButton).PerformClick()
+                            Dlg.Close()
+                        End Sub,
+                        Sub(Dlg)
+                            Find(Of TextBox)(Dlg, "Nazev").Text = "Rakousko CT"
+                            Find(Of Button)(Dlg, "BtnOK").PerformClick()
                         End Sub)
                 Dim Ceniky = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Struktura, "cboRegionlaniCenik")
                 Assert.Contains("Rakousko CT", Ceniky.Items.Cast(Of Infragistics.Win.ValueListItem).Select(Function(i) i.DisplayText))
