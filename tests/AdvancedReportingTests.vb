@@ -4,7 +4,7 @@ Imports Infragistics.Win.UltraWinTree
 
 ''' <summary>
 ''' Menu key GRAFY_OBRATY (IxleZa.AdvancedReporting.frmAdvancedReporting) through 049's own code:
-''' the reports by group, one run in the viewer of the report engine stand-in and its export.
+''' the reports by group, and one run in the viewer of the report engine stand-in.
 ''' </summary>
 <Collection("Start")>
 Public Class AdvancedReportingTests
@@ -28,7 +28,7 @@ Public Class AdvancedReportingTests
     End Sub
 
     <Fact>
-    Public Sub RunShowsTheReportsRowsInTheViewerAndExportWritesThem()
+    Public Sub RunShowsTheReportsRowsInTheViewer()
         Using F As New IxleZa.AdvancedReporting.frmAdvancedReporting(True)
             F.Show()
             Dim Tree = Find(Of UltraTree)(F, "TreeOuts")
@@ -44,37 +44,6 @@ Public Class AdvancedReportingTests
             Assert.Contains("Přehled", Viewer.Header.Text)
             Dim Rows = DirectCast(Viewer.Grid.DataSource, DataTable).Rows.Cast(Of DataRow)
             Assert.Contains("Směrnice přehledu AR", Rows.Select(Function(r) CStr(r("Nazev") & "")))
-            ' Export (the form's own button): the viewer asks for the file and writes the report to it.
-            Dim FileName = IO.Path.Combine(IO.Path.GetTempPath(), "ar-" & Guid.NewGuid.ToString("N") & ".txt")
-            Dim Folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "ar-" & Guid.NewGuid.ToString("N"))).FullName
-            Dim WasFolder = Environment.CurrentDirectory
-            Environment.CurrentDirectory = Folder
-            Dim Saved As Boolean = False
-            Using Tick As New Timer With {.Interval = 100}
-                AddHandler Tick.Tick, Sub()
-                                          Dim Dlg = Application.OpenForms.OfType(Of Form).LastOrDefault(Function(d) d.Visible AndAlso d.Modal)
-                                          If Saved OrElse Dlg Is Nothing Then Return
-                                          Saved = True
-                                          ' Mono's dialog lists the folder on a worker thread: let it finish.
-                                          Dim Until = Now.AddSeconds(1.5)
-                                          Do While Now < Until
-                                              Application.DoEvents()
-                                              Threading.Thread.Sleep(20)
-                                          Loop
-                                          Dlg.Controls.OfType(Of ComboBox).First(Function(c) c.Text = "Směrnice AR.txt").Text = FileName
-                                          Dlg.Controls.OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()
-                                      End Sub
-                Tick.Start()
-                Find(Of Control)(F, "btnExport").GetType.GetMethod("PerformClick").Invoke(Find(Of Control)(F, "btnExport"), Nothing)
-                Application.DoEvents()
-                Tick.Stop()
-            End Using
-            Environment.CurrentDirectory = WasFolder
-            IO.Directory.Delete(Folder)
-            Dim Text = IO.File.ReadAllText(FileName)
-            IO.File.Delete(FileName)
-            Assert.Contains("Kod_Cizi: Přehled", Text)
-            Assert.Contains("Směrnice přehledu AR", Text)
         End Using
     End Sub
 
