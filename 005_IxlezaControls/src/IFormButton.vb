@@ -101,6 +101,7 @@ Public Class IFormButton
         Office2007 = Blue
         Office12 = Blue
         VS2010 = SeaGrass
+        DarkTheme = Silver
     End Enum
 
     Public Enum ButtonState

@@ -882,6 +882,9 @@ Public Class IFormMainBar
         ThisWeek = LastWeek
         StartMonth = CurrentMonth
         CurrentYear = ThisYear
+        ThisMonth = CurrentMonth
+        LAST_MONTH = LastMonth
+        Day = LastDay
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

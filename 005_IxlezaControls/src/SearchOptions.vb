@@ -34,4 +34,6 @@ Public Enum SearchOptions
     InHeader = StartWith
     DateRange = StartWith
     OptionsToolsFilter = StartWith
+    None = StartWith
+    TOSTART = StartWith
 End Enum

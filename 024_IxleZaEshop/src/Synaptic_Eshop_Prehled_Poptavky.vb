@@ -97,7 +97,7 @@ Public Class Synaptic_Eshop_Prehled_Poptavky
 
     Private Sub Grd_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles Grd.InitializeLayout
         Try
-            e.Layout.Override.CellClickAction = CellClickAction.RowSelect
+            e.Layout.Override.CellClickAction = UltraWinGrid.CellClickAction.RowSelect
 
             e.Layout.Override.DefaultRowHeight = 4
             e.Layout.Override.RowSizing = RowSizing.Free

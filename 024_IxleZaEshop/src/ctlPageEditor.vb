@@ -98,7 +98,7 @@ Public Class ctlPageEditor
             End If
 
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         Finally
             Database.Close(iRd, iCmd)
             HtmlTemp.Dispose()
@@ -163,7 +163,7 @@ Public Class ctlPageEditor
             Return New ImageInfoResponse("", ImageInfoResponse.ResponseStatus.ImageNotFoundInDatabase)
 
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
             Return New ImageInfoResponse("", ImageInfoResponse.ResponseStatus.OtherError)
         Finally
             Database.Close(iRd, iCmd)
@@ -236,7 +236,7 @@ Public Class ctlPageEditor
             Return New ImageDetailResponse("", "", "", 0, ImageDetailResponse.StatusResponse.NotFound)
 
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
             Return New ImageDetailResponse("", "", "", 0, ImageDetailResponse.StatusResponse.OtherError)
         Finally
             Database.Close(iRd, iCmd)
@@ -287,7 +287,7 @@ Public Class ctlPageEditor
             iCmd.ExecuteNonQuery()
 
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         Finally
             Database.Close(iCmd)
         End Try
@@ -301,7 +301,7 @@ Public Class ctlPageEditor
                 If File.ToUpper.StartsWith("FILE") Then SaveImageToDB(File)
             Next
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
@@ -342,7 +342,7 @@ Public Class ctlPageEditor
 
 
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         Finally
             Database.Close(iCmd)
         End Try
@@ -356,7 +356,7 @@ Public Class ctlPageEditor
             iCmd.ExecuteNonQuery()
 
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         Finally
             Database.Close(iCmd)
         End Try

@@ -30,6 +30,14 @@ Public Class Translator
                "WHEN 4 THEN N'Přislíbena podpora' WHEN 5 THEN N'Čeká na podporu' WHEN 6 THEN N'Schváleno' WHEN 7 THEN N'Změněno' ELSE N'' END as " & [Alias]
     End Function
 
+    ''' <summary>
+    ''' Vyraz T-SQL s textem Ano/Ne podle bitoveho sloupce Column tabulky Table (jmeno typu),
+    ''' pojmenovany jako sloupec.
+    ''' </summary>
+    Public Shared Function TSQLYesNo(ByVal Table As Type, ByVal Column As String) As String
+        Return "CASE WHEN " & Table.Name & "." & Column & " = 1 THEN N'Ano' ELSE N'Ne' END as " & Column
+    End Function
+
     ''' <summary>Vyraz T-SQL s prekladem textoveho sloupce do jazyka aplikace; texty se drzi v jednom jazyce, takze je to sloupec sam.</summary>
     Public Shared Function TSQLDynamic(ByVal Column As String) As String
         Return Column

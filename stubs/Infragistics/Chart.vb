@@ -18,13 +18,13 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Percentage = 0 : DataInterval : Smart
     End Enum
     Public Enum ChartTypeData
-        XAxisValues = 0 : XSeries : YAxisValues : YSeries : ChartAndLegend : Primary : ItemLabels : VariesBySeries : Row : RowData
+        XAxisValues = 0 : XSeries : YAxisValues : YSeries : ChartAndLegend : Primary : ItemLabels : VariesBySeries : Row : RowData : List
     End Enum
     Public Enum ColorModels
         LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style : LinearStart
     End Enum
     Public Enum ColorScaling
-        None = 0 : Increasing : Decreasing : Random : Oscillating
+        None = 0 : Increasing : Decreasing : Random : Oscillating : EntirePalette
     End Enum
     Public Enum LegendLocation
         Left = 0 : Right : Top : Bottom : Inside
@@ -39,7 +39,16 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Horizontal = 0 : VerticalLeftFacing : VerticalRightFacing : Custom
     End Enum
     Public Enum TooltipStyle
-        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent
+        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent : FormattedValue
+    End Enum
+    Public Enum SymbolIcon
+        None = 0 : Circle : Diamond : Square : Triangle : Cross : Character : Random
+    End Enum
+    Public Enum SymbolIconSize
+        [Auto] = 0 : Small : Medium : Large
+    End Enum
+    Public Enum LineCapStyle
+        Flat = 0 : Square : Round : Triangle : NoAnchor : SquareAnchor : RoundAnchor : DiamondAnchor : ArrowAnchor
     End Enum
     Public Enum ChartType
         LineChart = 0 : ColumnChart : BarChart : AreaChart : PieChart
@@ -58,6 +67,29 @@ Namespace Infragistics.UltraChart.Resources.Appearance
     End Class
     Public Class PaintElementCollection
         Inherits List(Of PaintElement)
+    End Class
+    Public Class SymbolIconAppearance
+        Public Property Icon As Global.Infragistics.UltraChart.Shared.Styles.SymbolIcon
+        Public Property IconSize As Global.Infragistics.UltraChart.Shared.Styles.SymbolIconSize
+        Public Property PE As PaintElement
+    End Class
+    Public Class LineStyle
+        Public Property StartStyle As Global.Infragistics.UltraChart.Shared.Styles.LineCapStyle
+        Public Property EndStyle As Global.Infragistics.UltraChart.Shared.Styles.LineCapStyle
+    End Class
+    Public Class LineAppearance
+        Public ReadOnly Property IconAppearance As New SymbolIconAppearance
+        Public ReadOnly Property LineStyle As New LineStyle
+        Public Property SplineTension As Single
+        Public Property Thickness As Integer
+    End Class
+    ''' <summary>How an area chart draws; the stand-in draws every chart type as lines.</summary>
+    Public Class AreaChartAppearance
+        Public ReadOnly Property LineAppearances As New List(Of LineAppearance)
+        Public Property LineDrawStyle As Global.Infragistics.UltraChart.Shared.Styles.LineDrawStyle
+        Public Property LineStartCapStyle As Global.Infragistics.UltraChart.Shared.Styles.LineCapStyle
+        Public Property LineEndCapStyle As Global.Infragistics.UltraChart.Shared.Styles.LineCapStyle
+        Public Property LineThickness As Integer
     End Class
 End Namespace
 
@@ -187,6 +219,7 @@ Namespace Infragistics.Win.UltraWinChart
         Public ReadOnly Property Effects As New ChartEffects
         Public ReadOnly Property Legend As New ChartLegend
         Public ReadOnly Property LineChart As New ChartLineAppearance
+        Public Property AreaChart As New AreaChartAppearance
         Public ReadOnly Property PieChart As New PieChartAppearance
         Public ReadOnly Property DoughnutChart As New PieChartAppearance
         Public ReadOnly Property ColumnChart As New ColumnChartAppearance

@@ -94,7 +94,7 @@ Namespace Infragistics.Win.UltraWinTree
         [Default] = 0 : Show : ShowIfNeeded : Hide
     End Enum
     Public Enum UpdateMode
-        [Default] = 0 : OnUpdate : OnCellChange : OnCellChangeOrLostFocus
+        [Default] = 0 : OnUpdate : OnCellChange : OnCellChangeOrLostFocus : OnActiveNodeChange
     End Enum
 End Namespace
 

@@ -546,6 +546,12 @@ Namespace Infragistics.Win.UltraWinEditors
                 Return SelectedIndex >= 0
             End Get
         End Property
+        ''' <summary>Whether an item shows this text.</summary>
+        Public ReadOnly Property IsItemInList(text As String) As Boolean
+            Get
+                Return Items.Cast(Of ValueListItem)().Any(Function(i) i.DisplayText = text)
+            End Get
+        End Property
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
             If _syncing Then Return

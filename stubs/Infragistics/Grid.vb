@@ -350,6 +350,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType)
             Grid.AutoResizeColumns(If(includeHeader, DataGridViewAutoSizeColumnsMode.AllCells, DataGridViewAutoSizeColumnsMode.DisplayedCellsExceptHeader))
         End Sub
+        ''' <summary>As the two-argument form; the header (third argument) is measured too.</summary>
+        Public Sub PerformAutoResizeColumns(sizeHiddenColumns As Boolean, type As PerformAutoSizeType, includeHeader As Boolean)
+            PerformAutoResizeColumns(includeHeader, type)
+        End Sub
         Public Sub Reset()
         End Sub
     End Class
@@ -1434,6 +1438,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event CellChange As EventHandler(Of CellEventArgs)
         Public Event BeforeCellUpdate As EventHandler(Of BeforeCellUpdateEventArgs)
         Public Event AfterCellUpdate As EventHandler(Of CellEventArgs)
+        ''' <summary>Raised after a cell of a column with a value list took a new value (its list closed).</summary>
+        Public Event AfterCellListCloseUp As EventHandler(Of CellEventArgs)
         Public Event BeforeExitEditMode As CancelEventHandler
         Public Event AfterExitEditMode As EventHandler
         Public Event BeforeEnterEditMode As CancelEventHandler
@@ -1909,6 +1915,7 @@ Namespace Infragistics.Win.UltraWinGrid
             If col Is Nothing Then Return
             Dim r = RowOf(MyBase.Rows(e.RowIndex))
             RaiseEvent AfterCellUpdate(Me, New CellEventArgs(r.Cells(col)))
+            If col.ValueList IsNot Nothing Then RaiseEvent AfterCellListCloseUp(Me, New CellEventArgs(r.Cells(col)))
             If UpdateMode = UpdateMode.OnCellChange OrElse UpdateMode = UpdateMode.OnCellChangeOrLostFocus Then r.Update()
             RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, True))
         End Sub

@@ -104,5 +104,13 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property NodeSpacingBefore As Integer
         Public Property ReserveImageSpace As DefaultableBoolean
         Public Property SelectionType As SelectType
+        Public Property AllowAutoDragExpand As AllowAutoDragExpand
+        Public Property AllowCopy As DefaultableBoolean
+        Public Property AllowCut As DefaultableBoolean
+        Public Property AllowDelete As DefaultableBoolean
+        Public Property AllowPaste As DefaultableBoolean
+        Public Property CellClickAction As CellClickAction
+        Public Property Multiline As DefaultableBoolean
+        Public Property ShowEditorButtons As ShowEditorButtons
     End Class
 End Namespace

@@ -182,7 +182,7 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows ReadOnly Property Nodes As TreeNodesCollection
         Public ReadOnly Property Override As New NodeOverride
         Public ReadOnly Property LeftImages As New List(Of Object)
-        Public ReadOnly Property Cells As New Dictionary(Of String, Object)
+        Public ReadOnly Property Cells As New UltraTreeNodeCellsCollection
         Public Property DataKey As Object
         Public Property Visible As Boolean = True
         Public Property Enabled As Boolean = True
@@ -340,6 +340,11 @@ Namespace Infragistics.Win.UltraWinTree
     End Class
 
     Public Class UltraTreeNodeColumn
+        Public Property AllowCellEdit As AllowCellEdit
+        Public Property HeaderAppearance As New Appearance
+        Public Property CellAppearance As New Appearance
+        Public Property AutoSizeMode As ColumnAutoSizeMode
+        Public ReadOnly Property LayoutInfo As New UltraTreeNodeColumnLayoutInfo
         Public Property Key As String = ""
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
@@ -378,12 +383,16 @@ Namespace Infragistics.Win.UltraWinTree
         End Function
     End Class
     Public Class UltraTreeColumnSet
+        Public Property BorderStyleCell As UIElementBorderStyle
         Public Property Key As String = ""
         Public ReadOnly Property Columns As New TreeColumnsCollection
     End Class
     Public Class UltraTreeColumnSettings
         Public Property RootColumnSet As New UltraTreeColumnSet
         Public Property AutoFitColumns As Integer
+        Public Property CellAppearance As New Appearance
+        Public Property CellWrapText As DefaultableBoolean
+        Public Property HeaderStyle As HeaderStyle
     End Class
     Public Class UltraTreeNodeColumnHeaderUIElement
         Inherits UIElement

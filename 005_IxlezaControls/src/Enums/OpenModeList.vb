@@ -9,5 +9,7 @@ Namespace Enums
         [New] = _New
         Insert_New_Row = _New
         Update = _Edit
+        Add = _New
+        Edit = _Edit
     End Enum
 End Namespace

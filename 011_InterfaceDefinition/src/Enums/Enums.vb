@@ -383,6 +383,11 @@ Namespace Enums
         SubmenuLeft
         SubmenuRight
         SubmenuBottom
+        ' Names that 024's menu editor uses for the same menus.
+        TopMenu = SubmenuTop
+        LeftMenu = SubmenuLeft
+        RightMenu = SubmenuRight
+        BottomMenu = SubmenuBottom
     End Enum
 
     ''' <summary>
@@ -402,6 +407,10 @@ Namespace Enums
         Downloads
         Career
         FreeArticle = 99
+        ' Names that 024's page editor uses for the same categories.
+        About_Us = AboutUs
+        Informations = Infos
+        User_Defined = FreeArticle
     End Enum
 
     ''' <summary>
