@@ -849,7 +849,7 @@ Public Class IFormMainBar
     ''' SortedList orders by key, so the OR chain follows key order, not the order of the Add calls.
     ''' </summary>
     Private SearchColumnsText As New SortedList(Of String, SearchColumn)
-    Private SearchColumnsDate As SortedList(Of String, SearchColumn)
+    Private SearchColumnsDate As New SortedList(Of String, SearchColumn)
     Private Class SearchColumn
         Public Property Key As String = ""
         Public Property Text As String = ""

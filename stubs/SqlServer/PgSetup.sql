@@ -189,3 +189,5 @@ CREATE FUNCTION dbo.ixl_isnull_empty(numeric) RETURNS numeric LANGUAGE sql IMMUT
 CREATE FUNCTION dbo.ixl_isnull_empty(double precision) RETURNS double precision LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, 0)';
 CREATE FUNCTION dbo.ixl_isnull_empty(boolean) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, false)';
 CREATE FUNCTION dbo.ixl_isnull_empty(timestamp) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, ''1900-01-01'')';
+-- isnull(x, '') = '': x's value (or '' converted to x's type when null) equals '' converted to that type
+CREATE FUNCTION dbo.ixl_isempty(anyelement) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT dbo.ixl_isnull_empty($1) IS NOT DISTINCT FROM dbo.ixl_isnull_empty(CASE WHEN false THEN $1 END)';

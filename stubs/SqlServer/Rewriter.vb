@@ -477,7 +477,12 @@ Public Class Rewriter
                                 emit("dbo." & t.Text.ToLowerInvariant() & "('" & Tok(i + 2).Value.Replace("'", "") & "', " & rest & ")")
                             Case "ISNULL"
                                 Dim args = Split(i + 2, j)
-                                If args.Count = 2 AndAlso args(1)(1) - args(1)(0) = 1 AndAlso Tok(args(1)(0)).Kind = TokKind.Str AndAlso Tok(args(1)(0)).Value = "" Then
+                                If args.Count = 2 AndAlso args(1)(1) - args(1)(0) = 1 AndAlso Tok(args(1)(0)).Kind = TokKind.Str AndAlso Tok(args(1)(0)).Value = "" AndAlso
+                                   (Tok(j + 1).Text = "=" OrElse Tok(j + 1).Text = "<>" OrElse Tok(j + 1).Text = "!=") AndAlso Tok(j + 2).Kind = TokKind.Str AndAlso Tok(j + 2).Value = "" Then
+                                    ' isnull(x, '') = '' : x is null or holds what '' converts to in its type (0 for a number).
+                                    emit(If(Tok(j + 1).Text = "=", "", "not ") & "dbo.ixl_isempty(" & Range(args(0)(0), args(0)(1)) & ")")
+                                    i = j + 3 : Continue While
+                                ElseIf args.Count = 2 AndAlso args(1)(1) - args(1)(0) = 1 AndAlso Tok(args(1)(0)).Kind = TokKind.Str AndAlso Tok(args(1)(0)).Value = "" Then
                                     emit("dbo.ixl_isnull_empty(" & Range(args(0)(0), args(0)(1)) & ")")
                                 Else
                                     done = False
