@@ -102,7 +102,8 @@ CREATE TABLE SHOP_CustomLinks (
     Link nvarchar(500) NULL,
     NewWindow int NULL,
     RegisteredOnly int NULL,
-    IsCatalog int NULL
+    IsCatalog int NULL,
+    LinkType int NULL
 )
 GO
 
@@ -128,4 +129,10 @@ CREATE TABLE SHOP_BrandsConfiguration (
     ID_Brand int NULL,
     ID_Status int NULL
 )
+GO
+
+-- Orders that came from the shop carry ID_Uzivatel -55; an item's total after discount.
+ALTER TABLE OBJEDNAVKY ADD ID_Uzivatel int NULL
+GO
+ALTER TABLE OBJEDNAVKY_Polozky ADD Cena_Celkem_PoSleve float NULL
 GO

@@ -92,4 +92,131 @@ Public Class EshopTests
             Assert.Equal("Ano", Row.Cells("Blokovano").Value)
         End Using
     End Sub
+
+    ''' <summary>The shop's figures for the last month: visits, customers, orders and turnover.</summary>
+    Private Shared Function Info() As String()
+        ' As MainForm's RunModuleInternal opens ESHOP_INFO.
+        Using F As New IxleZa.Eshop.WebshopInfo
+            F.Show()
+            Application.DoEvents()
+            Return {"LblPocetNavstev", "LblPocetZakazniku", "LblPocetObjednavek", "LblObrat"}.Select(Function(n) Find(Of Control)(F, n).Text).ToArray
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub ESHOP_INFO_CountsTheMonthsVisitsCustomersAndShopOrders()
+        Dim Pred = Info()
+        Dim A = Insert("SYSTEM_KONTAKTY", "INSERT INTO SYSTEM_KONTAKTY (NazevFirmy) VALUES (N'Eshop A')")
+        Dim B = Insert("SYSTEM_KONTAKTY", "INSERT INTO SYSTEM_KONTAKTY (NazevFirmy) VALUES (N'Eshop B')")
+        For Each K In {A, A, B}
+            Insert("SHOP_Visits", "INSERT INTO SHOP_Visits (ID_Kontakt, Datum_LogIn) VALUES (" & K & ", getdate())")
+        Next
+        ' A visit before the range is not counted.
+        Insert("SHOP_Visits", "INSERT INTO SHOP_Visits (ID_Kontakt, Datum_LogIn) VALUES (" & B & ", dateadd(month, -3, getdate()))")
+        ' An order from the shop (user -55) with two items, and one made in the program.
+        Dim Shop = Insert("OBJEDNAVKY", "INSERT INTO OBJEDNAVKY (ID_Typ, Datum, ID_Uzivatel, ID_Kontakt) VALUES (1, getdate(), -55, " & A & ")")
+        Insert("OBJEDNAVKY_Polozky", "INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, Cena_Celkem_PoSleve) VALUES (" & Shop & ", 1000)")
+        Insert("OBJEDNAVKY_Polozky", "INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, Cena_Celkem_PoSleve) VALUES (" & Shop & ", 234.5)")
+        Insert("OBJEDNAVKY", "INSERT INTO OBJEDNAVKY (ID_Typ, Datum, ID_Uzivatel, ID_Kontakt) VALUES (1, getdate(), 1, " & A & ")")
+        Dim Po = Info()
+        Assert.Equal(CInt(Pred(0)) + 3, CInt(Po(0)))
+        Assert.Equal(CInt(Pred(1)) + 2, CInt(Po(1)))
+        Assert.Equal(CInt(Pred(2)) + 1, CInt(Po(2)))
+        If CInt(Pred(2)) = 0 Then Assert.StartsWith("1 234.50,- ", Po(3).Trim)
+    End Sub
+
+    <Fact>
+    Public Sub ESHOP_PageEdit_EditsAndSavesAPage()
+        Dim Page = Insert("SHOP_Pages", "INSERT INTO SHOP_Pages (Title, Seo, Lang, PageCategoryID, HtmlDoc) VALUES (N'O firmě', N'O-firme-cz', 0, 2, N'<p>Původní text</p>')")
+        ' As MainForm's RunModuleInternal opens ESHOP_PageEdit.
+        Using F As New IxleZa.Eshop.frmPages
+            F.Show()
+            Application.DoEvents()
+            Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+            Dim Row = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = Page)
+            Assert.Equal("čeština", Row.Cells("LangName").Value)
+            SelectRow(Grd, "ID", Page)
+            Dim Editor = Find(Of Ixleza.HTML.Editor.HTMLEditor)(F, "HtmlEditor1")
+            Assert.Equal("<p>Původní text</p>", Editor.DocumentHTML)
+            Dim Ulozit = Find(Of Control)(F, "btnSave")
+            Assert.False(Ulozit.Enabled)
+            Editor.Controls(0).Text = "<html><body><p>Nový text</p></body></html>"
+            Assert.True(Ulozit.Enabled)
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ulozit, {EventArgs.Empty})
+            Application.DoEvents()
+            Assert.Equal("<p>Nový text</p>", Value("SELECT HtmlDoc FROM SHOP_Pages WHERE ID=@ID", Page))
+            Assert.False(Ulozit.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ESHOP_POPTAVKY_ListsRequestsFromTheShop()
+        Dim Partner = Insert("SYSTEM_KONTAKTY", "INSERT INTO SYSTEM_KONTAKTY (NazevFirmy) VALUES (N'Poptávající s.r.o.')")
+        Dim Product = Insert("SKLAD_Produkty", "INSERT INTO SKLAD_Produkty (Kod_Zbozi, Nazev_Polozky) VALUES (N'PT-01', N'Těsnění')")
+        Dim Request = Insert("eshop_prehledpoptavky", "INSERT INTO eshop_prehledpoptavky (ID_Produkt, ID_Kontakt, Datum, Mnozstvi) VALUES (" & Product & ", " & Partner & ", getdate(), 3)")
+        ' As MainForm's RunModuleInternal opens ESHOP_POPTAVKY.
+        Using F As New IxleZa.Eshop.FrmPrehledPoptavek
+            F.Show()
+            Application.DoEvents()
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Dim Row = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = Request)
+            Assert.Equal("Poptávající s.r.o.", Row.Cells("Nazev_Firmy").Value)
+            Assert.Equal("PT-01", Row.Cells("Kod_Zbozi").Value)
+            Assert.Equal(3.0, CDbl(Row.Cells("Mnozstvi").Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ESHOP_CUSTOMLINKS_ListsAndDeletesLinks()
+        Dim Link = Insert("SHOP_CustomLinks", "INSERT INTO SHOP_CustomLinks (Name, [Desc], Link, NewWindow, RegisteredOnly, IsCatalog) VALUES (N'Katalog', N'Online katalog', N'http://katalog.example', 1, 0, 1)")
+        ' As MainForm's RunModuleInternal opens ESHOP_CUSTOMLINKS.
+        Using F As New IxleZa.Eshop.frmCustomLinks
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Control)(F, "CtlCustomLinks1")
+            Dim Grd = Find(Of UltraGrid)(Seznam, "IxleZaGrid1")
+            Dim Row = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = Link)
+            Assert.Equal("Ano", Row.Cells("NewWindow").Value)
+            Assert.Equal("Ne", Row.Cells("RegisteredOnly").Value)
+            SelectRow(Grd, "ID", Link)
+            Assert.Equal(1, Answering(Sub() Tool(Seznam, "Delete"), DialogResult.Yes))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM SHOP_CustomLinks WHERE ID=@ID", Link)))
+            Assert.DoesNotContain(Grd.Rows.Cast(Of UltraGridRow), Function(r) CInt(r.Cells("ID").Value) = Link)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ESHOP_DOWNLOADS_ListsAndDeletesFiles()
+        Dim File = Insert("SHOP_DOWNLOADS", "INSERT INTO SHOP_DOWNLOADS (FileTitle, FileGroup, FileDescription, FileName) VALUES (N'Ceník 2027', N'Ceníky', N'Platný ceník', N'cenik2027.pdf')")
+        ' As MainForm's RunModuleInternal opens ESHOP_DOWNLOADS.
+        Using F As New IxleZa.Eshop.frmDownloads
+            F.Show()
+            Application.DoEvents()
+            Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+            Dim Row = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = File)
+            Assert.Equal("cenik2027.pdf", Row.Cells("FileName").Value)
+            SelectRow(Grd, "ID", File)
+            Assert.Equal(1, Answering(Sub() Tool(F, "Delete"), DialogResult.Yes))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM SHOP_DOWNLOADS WHERE ID=@ID", File)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ESHOP_NASTAVENI_StoresABrandsPreferenceForAGroup()
+        Made.Add("DELETE FROM SHOP_BrandsConfiguration WHERE ID_ConstGroup IN (100001, 100002)")
+        ' As MainForm's RunModuleInternal opens ESHOP_NASTAVENI.
+        Using F As New IxleZa.Eshop.frmMarkSelection
+            F.Show()
+            Application.DoEvents()
+            Dim Tree = Find(Of UltraTree)(F, "treeStructure")
+            Dim Filtry = Tree.Nodes.Cast(Of UltraTreeNode).Single(Function(n) n.Text = "Filtry")
+            Filtry.Selected = True
+            Application.DoEvents()
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            SelectRow(Grd, "BrandName", "NORDFILTR")
+            Tool(F, "SetPreffered")
+            Assert.Equal(1, CInt(Value("SELECT ID_Status FROM SHOP_BrandsConfiguration WHERE ID_Partner=-1 AND ID_ConstGroup=100001 AND ID_Level=0 AND ID_Brand=9001")))
+            Assert.Equal(1, CInt(Filtry.Cells("Prefered").Value))
+        End Using
+    End Sub
 End Class

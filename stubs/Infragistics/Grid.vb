@@ -761,8 +761,12 @@ Namespace Infragistics.Win.UltraWinGrid
             Set(value As Object)
                 Dim drv = TryCast(Row_.ListObject, DataRowView)
                 If drv IsNot Nothing AndAlso Not Column_.Unbound AndAlso drv.DataView.Table.Columns.Contains(Column_.Key) Then
+                    Dim Changed = Not Equals(drv(Column_.Key), If(value, DBNull.Value))
                     drv(Column_.Key) = If(value, DBNull.Value)
                     If Shown IsNot Nothing Then Shown.DataGridView.InvalidateCell(Shown)
+                    ' A value set by code is an update of the cell, as one typed in.
+                    Dim g = If(Shown Is Nothing, Nothing, TryCast(Shown.DataGridView, UltraGrid))
+                    If Changed AndAlso g IsNot Nothing Then g.RaiseAfterCellUpdate(Me)
                 Else
                     Dim c = Shown
                     If c IsNot Nothing Then c.Value = value
@@ -1516,6 +1520,9 @@ Namespace Infragistics.Win.UltraWinGrid
             If e.ScrollOrientation = ScrollOrientation.VerticalScroll Then RaiseEvent AfterRowRegionScroll(Me, New RowScrollRegionEventArgs(ActiveRowScrollRegion))
         End Sub
 
+        Friend Sub RaiseAfterCellUpdate(cell As UltraGridCell)
+            If Not _binding Then RaiseEvent AfterCellUpdate(Me, New CellEventArgs(cell))
+        End Sub
         Friend Sub RaiseRowExpansion(row As UltraGridRow)
             If row.Expanded Then RaiseEvent AfterRowExpanded(Me, New RowEventArgs(row)) Else RaiseEvent AfterRowCollapsed(Me, New RowEventArgs(row))
         End Sub
