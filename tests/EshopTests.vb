@@ -45,14 +45,15 @@ Public Class EshopTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Runs Action, answering every message box it shows with Answer; returns their count.</summary>
-    Private Shared Function Answering(Action As Action, Answer As DialogResult) As Integer
+    ''' <summary>Runs Action, answering every message box or dialog it shows (after Fill) with Answer; returns their count.</summary>
+    Private Shared Function Answering(Action As Action, Answer As DialogResult, Optional Fill As Action(Of Form) = Nothing) As Integer
         Dim Answered As New List(Of Form)
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
                                       Dim Box = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Answered.Contains(f))
                                       If Box Is Nothing Then Return
                                       Answered.Add(Box)
+                                      If Fill IsNot Nothing Then Fill(Box)
                                       Box.BeginInvoke(New MethodInvoker(Sub() Box.DialogResult = Answer))
                                   End Sub
             Tick.Start()
@@ -90,6 +91,14 @@ Public Class EshopTests
             Assert.Equal(1, CInt(Value("SELECT count(*) FROM SHOP_BlackList WHERE IPAdresa=N'10.9.8.7'")))
             Row = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("id").Value) = Visit)
             Assert.Equal("Ano", Row.Cells("Blokovano").Value)
+            ' Blocking it again keeps one row; unblocking frees the address.
+            SelectRow(Grd, "id", Visit)
+            Answering(Sub() Tool(F, "AddToBlackList"), DialogResult.Yes)
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM SHOP_BlackList WHERE IPAdresa=N'10.9.8.7'")))
+            SelectRow(Grd, "id", Visit)
+            Assert.Equal(1, Answering(Sub() Tool(F, "RemoveFromBlackList"), DialogResult.Yes))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM SHOP_BlackList WHERE IPAdresa=N'10.9.8.7'")))
+            Assert.Equal("Ne", Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("id").Value) = Visit).Cells("Blokovano").Value)
         End Using
     End Sub
 
@@ -217,6 +226,137 @@ Public Class EshopTests
             Tool(F, "SetPreffered")
             Assert.Equal(1, CInt(Value("SELECT ID_Status FROM SHOP_BrandsConfiguration WHERE ID_Partner=-1 AND ID_ConstGroup=100001 AND ID_Level=0 AND ID_Brand=9001")))
             Assert.Equal(1, CInt(Filtry.Cells("Prefered").Value))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A new page's address is made from its title without accents, with the language's suffix;
+    ''' an address that a page already has gets the next number.
+    ''' </summary>
+    <Fact>
+    Public Sub ESHOP_PageEdit_NewPageGetsAFreeAddress()
+        Insert("SHOP_Pages", "INSERT INTO SHOP_Pages (Title, Seo, Lang, PageCategoryID) VALUES (N'Nový článek', N'Novy-clanek-cz', 0, 99)")
+        Made.Add("DELETE FROM SHOP_Pages WHERE Seo=N'Novy-clanek-cz2'")
+        Using F As New IxleZa.Eshop.frmPages
+            F.Show()
+            Application.DoEvents()
+            Dim Seo As String = Nothing
+            Answering(Sub() Tool(Find(Of Control)(F, "CtlPages1"), "Add"), DialogResult.OK,
+                      Sub(Dlg)
+                          Find(Of Control)(Dlg, "txtTitulek").Text = "Nový článek"
+                          Seo = Find(Of Control)(Dlg, "txtTitulekSEO").Text
+                      End Sub)
+            Assert.Equal("Novy-clanek-cz2", Seo)
+            Assert.Equal("Nový článek", Value("SELECT Title FROM SHOP_Pages WHERE Seo=N'Novy-clanek-cz2'"))
+            Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+            Assert.Contains(Grd.Rows.Cast(Of UltraGridRow), Function(r) r.Cells("Seo").Value = "Novy-clanek-cz2")
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A page's local images are kept in the database when it is saved, come back from there when
+    ''' the file is gone, and leave the database when the page no longer shows them.
+    ''' </summary>
+    <Fact>
+    Public Sub ESHOP_PageEdit_KeepsThePagesImagesInTheDatabase()
+        Dim Obrazek = IO.Path.Combine(IO.Path.GetTempPath(), "eshop-logo-" & Guid.NewGuid.ToString("N") & ".png")
+        IO.File.WriteAllBytes(Obrazek, {1, 2, 3, 4, 5})
+        Dim Src = New Uri(Obrazek).AbsoluteUri
+        Dim Page = Insert("SHOP_Pages", "INSERT INTO SHOP_Pages (Title, Lang, HtmlDoc) VALUES (N'Galerie', 0, N'')")
+        Made.Insert(0, "DELETE FROM SHOP_Pages_Images WHERE PageID=" & Page)
+        Dim Edit = Sub(Html As String)
+                       Using F As New IxleZa.Eshop.frmPages
+                           F.Show()
+                           Application.DoEvents()
+                           SelectRow(Find(Of UltraGrid)(F, "IxleZaGrid1"), "ID", Page)
+                           If Html Is Nothing Then
+                               Src = Find(Of Ixleza.HTML.Editor.HTMLEditor)(F, "HtmlEditor1").GetImageSrcs.Single
+                               Return
+                           End If
+                           Find(Of Ixleza.HTML.Editor.HTMLEditor)(F, "HtmlEditor1").Controls(0).Text = Html
+                           GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(F, "btnSave"), {EventArgs.Empty})
+                       End Using
+                   End Sub
+        Edit("<p>Logo</p><img src=""" & Src & """>")
+        Assert.Equal(5L, CLng(Value("SELECT FileLenght FROM SHOP_Pages_Images WHERE PageID=@ID", Page)))
+        IO.File.Delete(Obrazek)
+        Edit(Nothing)
+        ' The copy is written to a folder of its own, and the page shows it.
+        Assert.NotEqual(New Uri(Obrazek).AbsoluteUri, Src)
+        Assert.Equal({CByte(1), CByte(2), CByte(3), CByte(4), CByte(5)}, IO.File.ReadAllBytes(Src.Substring("file:///".Length)))
+        Edit("<p>Bez loga</p>")
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM SHOP_Pages_Images WHERE PageID=@ID", Page)))
+    End Sub
+
+    ''' <summary>A group without its own setting for a brand takes its parent group's.</summary>
+    <Fact>
+    Public Sub ESHOP_NASTAVENI_SubgroupInheritsTheParentsSetting()
+        Made.Add("DELETE FROM SHOP_BrandsConfiguration WHERE ID_ConstGroup IN (100001, 100002)")
+        Value("INSERT INTO SHOP_BrandsConfiguration (ID_Partner, ID_ConstGroup, ID_Level, ID_Brand, ID_Status) VALUES (-1, 100001, 0, 9001, 2)")
+        Using F As New IxleZa.Eshop.frmMarkSelection
+            F.Show()
+            Application.DoEvents()
+            Dim Filtry = Find(Of UltraTree)(F, "treeStructure").Nodes.Cast(Of UltraTreeNode).Single(Function(n) n.Text = "Filtry")
+            Assert.Equal(1, CInt(Filtry.Cells("Hidden").Value))
+            Filtry.Expanded = True
+            Application.DoEvents()
+            Dim Olejovy = Filtry.Nodes.Cast(Of UltraTreeNode).Single(Function(n) n.Text = "Olejový filtr")
+            Olejovy.Selected = True
+            Application.DoEvents()
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Dim Nordfiltr = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) r.Cells("BrandName").Value = "NORDFILTR")
+            Assert.Equal(2, CInt(Nordfiltr.Cells("State").Value))
+            Assert.Equal("Podle nadřízené větve", Nordfiltr.Cells("ParentState").Value)
+            Assert.Equal(0, CInt(Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) r.Cells("BrandName").Value = "AUTODIL-CZ").Cells("State").Value))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM SHOP_BrandsConfiguration WHERE ID_ConstGroup=100002")))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A partner's brand selection (opened for other parts through EshopInterface, as the program
+    ''' hands it on at start) starts from the setting for all partners and stores its own.
+    ''' </summary>
+    <Fact>
+    Public Sub ESHOP_BrandConfiguration_StoresThePartnersOwnSetting()
+        Dim Partner = Insert("SYSTEM_KONTAKTY", "INSERT INTO SYSTEM_KONTAKTY (NazevFirmy) VALUES (N'Eshop Partner')")
+        Made.Add("DELETE FROM SHOP_BrandsConfiguration WHERE ID_ConstGroup IN (100001, 100002)")
+        Value("INSERT INTO SHOP_BrandsConfiguration (ID_Partner, ID_ConstGroup, ID_Level, ID_Brand, ID_Status) VALUES (-1, 100001, 0, 9001, 2)")
+        Core.NETCore.Eshop.EshopInterface.SetNew(IxleZa.Eshop.PCL.GetInterface)
+        Dim Zdedeno As Integer = -1
+        Answering(Sub() Core.NETCore.Eshop.EshopInterface.GetInterface.BrandConfiguration(Partner), DialogResult.Cancel,
+                  Sub(Dlg)
+                      Find(Of UltraTree)(Dlg, "treeStructure").Nodes.Cast(Of UltraTreeNode).Single(Function(n) n.Text = "Filtry").Selected = True
+                      Dim Grd = Find(Of UltraGrid)(Dlg, "Grd")
+                      Zdedeno = CInt(Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) r.Cells("BrandName").Value = "NORDFILTR").Cells("State").Value)
+                      SelectRow(Grd, "BrandName", "NORDFILTR")
+                      Tool(Dlg, "SetPreffered")
+                  End Sub)
+        Assert.Equal(2, Zdedeno)
+        Assert.Equal(1, CInt(Value("SELECT ID_Status FROM SHOP_BrandsConfiguration WHERE ID_Partner=@ID AND ID_ConstGroup=100001 AND ID_Brand=9001", Partner)))
+        Assert.Equal(2, CInt(Value("SELECT ID_Status FROM SHOP_BrandsConfiguration WHERE ID_Partner=-1 AND ID_ConstGroup=100001 AND ID_Brand=9001")))
+    End Sub
+
+    ''' <summary>
+    ''' A file to download is added with its group; a new one that is cancelled leaves no row
+    ''' behind (its ID is taken when the dialog opens).
+    ''' </summary>
+    <Fact>
+    Public Sub ESHOP_DOWNLOADS_AddsAFileAndACancelledOneLeavesNoRow()
+        Made.Add("DELETE FROM SHOP_DOWNLOADS WHERE FileTitle=N'Katalog 2027'")
+        Dim Pocet = CInt(Value("SELECT count(*) FROM SHOP_DOWNLOADS"))
+        Using F As New IxleZa.Eshop.frmDownloads
+            F.Show()
+            Application.DoEvents()
+            Answering(Sub() Tool(F, "Add"), DialogResult.OK,
+                      Sub(Dlg)
+                          Find(Of Control)(Dlg, "txtNazev").Text = "Katalog 2027"
+                          Find(Of Control)(Dlg, "cmbGroup").Text = "Katalogy"
+                          Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                      End Sub)
+            Assert.Equal("Katalogy", Value("SELECT FileGroup FROM SHOP_DOWNLOADS WHERE FileTitle=N'Katalog 2027'"))
+            Assert.Contains(Find(Of UltraGrid)(F, "IxleZaGrid1").Rows.Cast(Of UltraGridRow), Function(r) r.Cells("FileTitle").Value = "Katalog 2027")
+            Answering(Sub() Tool(F, "Add"), DialogResult.Cancel, Sub(Dlg) Find(Of Button)(Dlg, "BtnStorno").PerformClick())
+            Assert.Equal(Pocet + 1, CInt(Value("SELECT count(*) FROM SHOP_DOWNLOADS")))
         End Using
     End Sub
 End Class

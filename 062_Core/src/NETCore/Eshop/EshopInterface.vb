@@ -3,9 +3,20 @@ Imports System.Windows.Forms
 
 Namespace NETCore.Eshop
 ''' <summary>
-''' Sprava e-shopu: soubory ke stazeni (SHOP_DOWNLOADS, obsah v FileData) a odkazy (SHOP_CustomLinks).
+''' Sprava e-shopu: okna e-shopu predana programem (SetNew), soubory ke stazeni (SHOP_DOWNLOADS, obsah v FileData) a odkazy (SHOP_CustomLinks).
 ''' </summary>
 Public Class EshopInterface
+    Private Shared iInterface As IxlezaInterface_Eshop = Nothing
+
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Eshop)
+        iInterface = Value
+    End Sub
+
+    Public Shared ReadOnly Property GetInterface() As IxlezaInterface_Eshop
+        Get
+            Return iInterface
+        End Get
+    End Property
 
     ''' <summary>Smaze soubor ke stazeni.</summary>
     Public Shared Sub DownloadsDelete(ByVal ID As Integer)
