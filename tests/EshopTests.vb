@@ -76,6 +76,8 @@ Public Class EshopTests
         Dim Partner = Insert("SYSTEM_KONTAKTY", "INSERT INTO SYSTEM_KONTAKTY (NazevFirmy, Mesto) VALUES (N'Eshop Zákazník', N'Brno')")
         Dim Visit = Insert("SHOP_Visits", "INSERT INTO SHOP_Visits (ID_Kontakt, ID_Provozovna, SessionType, Datum_LogIn, Datum_LogOut, Queries, IP) VALUES (" & Partner & ", " & Partner & ", 0, getdate(), getdate(), 7, N'10.9.8.7')")
         Made.Insert(0, "DELETE FROM SHOP_BlackList WHERE IPAdresa=N'10.9.8.7'")
+        Insert("SHOP_Visits", "INSERT INTO SHOP_Visits (ID_Kontakt, SessionType, Datum_LogIn, IP) VALUES (" & Partner & ", 0, dateadd(day, -40, getdate()), N'10.9.8.7')")
+        Insert("SHOP_SearchHistory", "INSERT INTO SHOP_SearchHistory (ID_Partner, Search_Description, Date) VALUES (" & Partner & ", N'Olejový filtr NF 101', getdate())")
         ' As MainForm's RunModuleInternal opens ESHOP_NAVSTEVY.
         Using F As New IxleZa.Eshop.FrmPrehledNavstev
             F.Show()
@@ -87,6 +89,12 @@ Public Class EshopTests
             Assert.Equal("Brno", Row.Cells("ADR_Mesto").Value)
             Assert.Equal("Ne", Row.Cells("Blokovano").Value)
             SelectRow(Grd, "id", Visit)
+            ' The partner's searches and the addresses the partner came from.
+            Dim Hledani = Find(Of UltraGrid)(Find(Of Control)(F, "Historylist1"), "Grd")
+            Assert.Equal("Olejový filtr NF 101", Hledani.Rows.Cast(Of UltraGridRow).Single.Cells("Search_Description").Value)
+            Dim Adresy = Find(Of UltraGrid)(Find(Of Control)(F, "Ipslist1"), "Grd").Rows.Cast(Of UltraGridRow).Single
+            Assert.Equal("10.9.8.7", Adresy.Cells("IP").Value)
+            Assert.Equal(2, CInt(Adresy.Cells("Pocet").Value))
             Assert.Equal(1, Answering(Sub() Tool(F, "AddToBlackList"), DialogResult.Yes))
             Assert.Equal(1, CInt(Value("SELECT count(*) FROM SHOP_BlackList WHERE IPAdresa=N'10.9.8.7'")))
             Row = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("id").Value) = Visit)

@@ -81,7 +81,7 @@ Partial Class FrmPrehledNavstev
         Me.UltraTabPageControl1 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
         Me.Historylist1 = New IxleZa.Eshop.historylist()
         Me.UltraTabPageControl3 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
-        Me.Ipslist1 = New IxleZa.Eshop.historylist()
+        Me.Ipslist1 = New IxleZa.Eshop.ipslist()
         Me.UltraTabPageControl2 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
         Me.UltraTabPageControl4 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
         Me.Panel1 = New System.Windows.Forms.Panel()
@@ -1228,7 +1228,7 @@ Partial Class FrmPrehledNavstev
     Friend WithEvents AxGridInfo1 As Core.AXGridInfo
     Friend WithEvents UltraToolbarsManager1 As Ixleza.Controls.IToolbar
     Friend WithEvents Historylist1 As IxleZa.Eshop.historylist
-    Friend WithEvents Ipslist1 As IxleZa.Eshop.historylist
+    Friend WithEvents Ipslist1 As IxleZa.Eshop.ipslist
     Friend WithEvents CtlVzhled1 As Core.ctlVzhled
     Private WithEvents UC1 As Infragistics.Win.UltraWinChart.UltraChart
     Private WithEvents UC2 As Infragistics.Win.UltraWinChart.UltraChart
