@@ -13,13 +13,17 @@ Public Class EshopTests
     Implements IDisposable
 
     Private ReadOnly Made As New List(Of String)
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
 
     Public Sub New(Fixture As StartFixture)
+        ' The start takes the language from the connect dialog; a Czech user here.
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
         For Each Stmt In Made
             Value(Stmt)
         Next
@@ -365,6 +369,35 @@ Public Class EshopTests
             Assert.Contains(Find(Of UltraGrid)(F, "IxleZaGrid1").Rows.Cast(Of UltraGridRow), Function(r) r.Cells("FileTitle").Value = "Katalog 2027")
             Answering(Sub() Tool(F, "Add"), DialogResult.Cancel, Sub(Dlg) Find(Of Button)(Dlg, "BtnStorno").PerformClick())
             Assert.Equal(Pocet + 1, CInt(Value("SELECT count(*) FROM SHOP_DOWNLOADS")))
+        End Using
+    End Sub
+
+    ''' <summary>The page editor's menus: a new item under the main menu, named and linked to a page, then deleted.</summary>
+    <Fact>
+    Public Sub ESHOP_PageEdit_AddsNamesAndDeletesAMenuItem()
+        Dim Page = Insert("SHOP_Pages", "INSERT INTO SHOP_Pages (Title, Seo, Lang, PageCategoryID) VALUES (N'Kontakty', N'Kontakty-cz', 0, 3)")
+        Made.Add("DELETE FROM SHOP_Menu WHERE Title IN (N'Nové menu', N'Kontakt')")
+        Using F As New IxleZa.Eshop.frmPages
+            F.Show()
+            Application.DoEvents()
+            Dim Taby = Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(F, "ITab1")
+            Taby.SelectedTab = Taby.Tabs("Menu")
+            Application.DoEvents()
+            Dim Strom = Find(Of Control)(F, "CtlMenuTree1")
+            Tool(Strom, "Add")
+            Dim ID = CInt(Value("SELECT max(ID) FROM SHOP_Menu WHERE Title=N'Nové menu' AND IDParent=-1 AND Lang=0 AND IDMenuCategory=1"))
+            Dim Nastaveni = Find(Of Control)(F, "CtlMenuSet2")
+            Find(Of Control)(Nastaveni, "txtNazev").Text = "Kontakt"
+            Dim Obsah = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Nastaveni, "cboObsah")
+            Obsah.SelectedItem = Obsah.Items.Cast(Of Infragistics.Win.ValueListItem).Single(Function(i) i.DisplayText = "Kontakty")
+            Dim Ulozit = Find(Of Control)(Nastaveni, "btnSave")
+            Assert.True(Ulozit.Enabled)
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ulozit, {EventArgs.Empty})
+            Assert.Equal(Page, CInt(Value("SELECT IDPage FROM SHOP_Menu WHERE ID=@ID AND Title=N'Kontakt'", ID)))
+            Dim Uzel = Find(Of UltraTree)(Strom, "UltraTree1").GetNodeByKey(ID)
+            Assert.Equal("Kontakt", Uzel.Text)
+            Tool(Strom, "Delete")
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM SHOP_Menu WHERE ID=@ID", ID)))
         End Using
     End Sub
 End Class
