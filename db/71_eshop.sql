@@ -100,8 +100,8 @@ CREATE TABLE SHOP_CustomLinks (
     Name nvarchar(250) NULL,
     [Desc] nvarchar(max) NULL,
     Link nvarchar(500) NULL,
-    NewWindow int NULL,
-    RegisteredOnly int NULL,
+    NewWindow bit NULL,
+    RegisteredOnly bit NULL,
     IsCatalog int NULL,
     LinkType int NULL
 )

@@ -400,4 +400,36 @@ Public Class EshopTests
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM SHOP_Menu WHERE ID=@ID", ID)))
         End Using
     End Sub
+
+    ''' <summary>A link is added and edited through its dialog, which shows its stored options again.</summary>
+    <Fact>
+    Public Sub ESHOP_CUSTOMLINKS_AddsAndEditsALink()
+        Made.Add("DELETE FROM SHOP_CustomLinks WHERE Link=N'http://servis.example'")
+        Using F As New IxleZa.Eshop.frmCustomLinks
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Control)(F, "CtlCustomLinks1")
+            Answering(Sub() Tool(Seznam, "Add"), DialogResult.OK,
+                      Sub(Dlg)
+                          Find(Of Control)(Dlg, "txtNazev").Text = "Servis"
+                          Find(Of Control)(Dlg, "txtOdkaz").Text = "http://servis.example"
+                          Find(Of CheckBox)(Dlg, "chbNoveOkno").Checked = True
+                          Find(Of CheckBox)(Dlg, "chkIsCatalog").Checked = True
+                          Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                      End Sub)
+            Dim ID = CInt(Value("SELECT ID FROM SHOP_CustomLinks WHERE Link=N'http://servis.example'"))
+            Dim Grd = Find(Of UltraGrid)(Seznam, "IxleZaGrid1")
+            SelectRow(Grd, "ID", ID)
+            Dim Volby As Boolean() = Nothing
+            Answering(Sub() Tool(Seznam, "Edit"), DialogResult.OK,
+                      Sub(Dlg)
+                          Volby = {"chbNoveOkno", "chbPouzeRegistrovani", "chkIsCatalog"}.Select(Function(n) Find(Of CheckBox)(Dlg, n).Checked).ToArray
+                          Find(Of Control)(Dlg, "txtNazev").Text = "Servisní portál"
+                          Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                      End Sub)
+            Assert.Equal({True, False, True}, Volby)
+            Assert.Equal("Servisní portál", Value("SELECT Name FROM SHOP_CustomLinks WHERE ID=@ID", ID))
+            Assert.Equal("Servisní portál", Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = ID).Cells("Name").Value)
+        End Using
+    End Sub
 End Class
