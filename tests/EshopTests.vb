@@ -432,4 +432,27 @@ Public Class EshopTests
             Assert.Equal("Servisní portál", Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = ID).Cells("Name").Value)
         End Using
     End Sub
+
+    ''' <summary>The visit trend: visits per month since the chosen year, months without visits at 0.</summary>
+    <Fact>
+    Public Sub ESHOP_NAVSTEVY_TrendCountsVisitsPerMonth()
+        Dim Partner = Insert("SYSTEM_KONTAKTY", "INSERT INTO SYSTEM_KONTAKTY (NazevFirmy) VALUES (N'Eshop Trend')")
+        Dim Pred As New List(Of Integer)
+        Dim Mesic = Date.Today.AddMonths(-2)
+        Dim Obdobi = Mesic.Year & "." & Mesic.Month.ToString("00")
+        Using F As New IxleZa.Eshop.FrmPrehledNavstev
+            F.Show()
+            Application.DoEvents()
+            Dim Trend = Function() As DataRow
+                            GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(F, "IFormButton1"), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                            Dim Tbl = CType(Find(Of Infragistics.Win.UltraWinChart.UltraChart)(F, "UC1").DataSource, DataTable)
+                            Return Tbl.Rows.Cast(Of DataRow).Single(Function(r) CStr(r("Obdobi")) = Obdobi)
+                        End Function
+            Dim Predtim = CInt(Trend()("Pocet"))
+            For Each Den In {1, 2, 3}
+                Insert("SHOP_Visits", "INSERT INTO SHOP_Visits (ID_Kontakt, Datum_LogIn) VALUES (" & Partner & ", '" & New Date(Mesic.Year, Mesic.Month, Den).ToString("yyyy-MM-dd") & "T10:00:00')")
+            Next
+            Assert.Equal(Predtim + 3, CInt(Trend()("Pocet")))
+        End Using
+    End Sub
 End Class
