@@ -143,7 +143,8 @@ Public Class EshopTests
         Assert.Equal(CInt(Pred(0)) + 3, CInt(Po(0)))
         Assert.Equal(CInt(Pred(1)) + 2, CInt(Po(1)))
         Assert.Equal(CInt(Pred(2)) + 1, CInt(Po(2)))
-        If CInt(Pred(2)) = 0 Then Assert.StartsWith("1 234.50,- ", Po(3).Trim)
+        ' Only the shop's orders make the turnover (no test leaves any).
+        Assert.StartsWith("1 234.50,- ", Po(3).Trim)
     End Sub
 
     <Fact>
