@@ -61,12 +61,6 @@ CREATE TABLE DOKLADY_CIS_InterniDoklady (
 )
 GO
 
--- The partner's name that the voucher lists show.
-CREATE VIEW std_NazevFirmy AS
-SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev_Firmy
-FROM SYSTEM_KONTAKTY
-GO
-
 -- The users' name view gains the user's centre, by which the tills of a centre are listed.
 DROP VIEW v_UZIVATELE_Jmeno
 GO

@@ -104,6 +104,7 @@ Public Class IFormButton
         Green = 3
         Default1 = Silver
         Enhanced = Blue
+        DarkTheme = Silver
     End Enum
 
     Public Enum ButtonState

@@ -908,6 +908,8 @@ Public Class IFormMainBar
         [Next] = LastDay
         ' Vsechny zaznamy: editory data se nenastavuji.
         VsechnyZaznamy = 0
+        ThisMonth = CurrentMonth
+        LAST_MONTH = LastMonth
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

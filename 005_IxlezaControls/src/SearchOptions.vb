@@ -58,4 +58,5 @@ Public Enum SearchOptions
     scoClearBeforeSearch = StartWith
     [Equals] = Exact
     All = Contains
+    TOSTART = StartWith
 End Enum

@@ -18,13 +18,13 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Percentage = 0 : DataInterval : Smart
     End Enum
     Public Enum ChartTypeData
-        XAxisValues = 0 : XSeries : YAxisValues : YSeries : ChartAndLegend : Primary : ItemLabels : VariesBySeries : Row : RowData : DefaultData : CategorySeries : XDateTimeYValue
+        XAxisValues = 0 : XSeries : YAxisValues : YSeries : ChartAndLegend : Primary : ItemLabels : VariesBySeries : Row : RowData : DefaultData : CategorySeries : XDateTimeYValue : List
     End Enum
     Public Enum ColorModels
         LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style : LinearStart
     End Enum
     Public Enum ColorScaling
-        None = 0 : Increasing : Decreasing : Random : Oscillating : Series
+        None = 0 : Increasing : Decreasing : Random : Oscillating : Series : EntirePalette
     End Enum
     Public Enum LegendLocation
         Left = 0 : Right : Top : Bottom : Inside
@@ -40,7 +40,7 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Horizontal = 0 : VerticalLeftFacing : VerticalRightFacing : Custom
     End Enum
     Public Enum TooltipStyle
-        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent : Template
+        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent : Template : FormattedValue
     End Enum
     Public Enum ChartType
         LineChart = 0 : ColumnChart : BarChart : AreaChart : PieChart

@@ -785,8 +785,12 @@ Namespace Infragistics.Win.UltraWinGrid
             Set(value As Object)
                 Dim drv = TryCast(Row_.ListObject, DataRowView)
                 If drv IsNot Nothing AndAlso Not Column_.Unbound AndAlso drv.DataView.Table.Columns.Contains(Column_.Key) Then
+                    Dim Changed = Not Equals(drv(Column_.Key), If(value, DBNull.Value))
                     drv(Column_.Key) = If(value, DBNull.Value)
                     If Shown IsNot Nothing Then Shown.DataGridView.InvalidateCell(Shown)
+                    ' A value set by code is an update of the cell, as one typed in.
+                    Dim g = If(Shown Is Nothing, Nothing, TryCast(Shown.DataGridView, UltraGrid))
+                    If Changed AndAlso g IsNot Nothing Then g.RaiseAfterCellUpdate(Me)
                 Else
                     Dim c = Shown
                     If c IsNot Nothing Then c.Value = value
@@ -1478,6 +1482,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event CellChange As EventHandler(Of CellEventArgs)
         Public Event BeforeCellUpdate As EventHandler(Of BeforeCellUpdateEventArgs)
         Public Event AfterCellUpdate As EventHandler(Of CellEventArgs)
+        ''' <summary>Raised after a cell of a column with a value list took a new value (its list closed).</summary>
+        Public Event AfterCellListCloseUp As EventHandler(Of CellEventArgs)
         Public Event BeforeExitEditMode As CancelEventHandler
         Public Event AfterExitEditMode As EventHandler
         Public Event BeforeEnterEditMode As CancelEventHandler
@@ -1554,6 +1560,9 @@ Namespace Infragistics.Win.UltraWinGrid
             If e.ScrollOrientation = ScrollOrientation.VerticalScroll Then RaiseEvent AfterRowRegionScroll(Me, New RowScrollRegionEventArgs(ActiveRowScrollRegion))
         End Sub
 
+        Friend Sub RaiseAfterCellUpdate(cell As UltraGridCell)
+            If Not _binding Then RaiseEvent AfterCellUpdate(Me, New CellEventArgs(cell))
+        End Sub
         Friend Sub RaiseRowExpansion(row As UltraGridRow)
             If row.Expanded Then RaiseEvent AfterRowExpanded(Me, New RowEventArgs(row)) Else RaiseEvent AfterRowCollapsed(Me, New RowEventArgs(row))
         End Sub
@@ -1956,6 +1965,7 @@ Namespace Infragistics.Win.UltraWinGrid
             If col Is Nothing Then Return
             Dim r = RowOf(MyBase.Rows(e.RowIndex))
             RaiseEvent AfterCellUpdate(Me, New CellEventArgs(r.Cells(col)))
+            If col.ValueList IsNot Nothing Then RaiseEvent AfterCellListCloseUp(Me, New CellEventArgs(r.Cells(col)))
             If UpdateMode = UpdateMode.OnCellChange OrElse UpdateMode = UpdateMode.OnCellChangeOrLostFocus Then r.Update()
             RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, True))
         End Sub
