@@ -882,6 +882,11 @@ Public Class IFormMainBar
         ThisWeek = LastWeek
         StartMonth = CurrentMonth
         CurrentYear = ThisYear
+        None = 0
+        Month = CurrentMonth
+        CurrentMonthStart = CurrentMonth
+        MesicVcera = LastMonth
+        Prev_Quarter = LastCompleteQuarter
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

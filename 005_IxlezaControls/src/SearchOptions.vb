@@ -34,4 +34,10 @@ Public Enum SearchOptions
     InHeader = StartWith
     DateRange = StartWith
     OptionsToolsFilter = StartWith
+    Standard = StartWith
+    StartText = StartWith
+    NotSet = StartWith
+    None = StartWith
+    NoOption = StartWith
+    All = StartWith
 End Enum

@@ -19,4 +19,11 @@ Public Class UI
     Public Shared Property CurrencyDigits As Integer = 2
 
     Public Shared Property MDIForm As IMDIForm
+
+    ''' <summary>Volby formularu, ktere casti predavaji prikazum SQL (Forms.Database.Batch: davka prikazu, jeden pokus).</summary>
+    Public Class Forms
+        Public Enum Database
+            Batch = 0
+        End Enum
+    End Class
 End Class

@@ -1,6 +1,12 @@
 Imports Core.CoreOld
 Imports System.Data.SqlClient
 Public Class Ciselnik
+    ''' <summary>Sloupec polozky ciselniku, jak ho bere GetItem (Val_1 nazev, Val_2 kod).</summary>
+    Public Enum KodPolozky
+        Nazev = 1
+        Kod = 2
+    End Enum
+
     Public Function Lib_GetVersion() As String
         Dim cRet As String = "n/a"
         Return cRet

@@ -45,7 +45,7 @@ Public Class Add_PolozkaDPH
             rst = Nothing
 
             ' Set even when no row was found.
-            LBlMena.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(Core.Setting.SettingForMenaKurz.HlavniObchodniMena, Ciselniky.Ciselnik.KodPolozky.Kod)
+            LBlMena.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(Core.Setting.SettingForMenaKurz.HlavniObchodniMena, Core.Ciselniky.Ciselnik.KodPolozky.Kod)
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try

@@ -118,7 +118,7 @@ Public Class DPH_Sestavy
                 Core.NETCore.UserInterface.FormManager.Show(Form, Me)
 
             Case 4
-                Dim Form As New Tisk_DPH_SouhrnneHlaseniDoklady()
+                Dim Form As New Tisk_DPH_SouhrnneHlaseni()
                 Core.NETCore.UserInterface.FormManager.Show(Form, Me)
 
 

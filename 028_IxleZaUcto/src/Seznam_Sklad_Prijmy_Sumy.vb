@@ -1,4 +1,4 @@
-Imports Ixleza.Core
+Imports Core
 Imports Ixleza.Controls
 Imports System.ComponentModel
 Imports Infragistics.Win.UltraWinToolbars

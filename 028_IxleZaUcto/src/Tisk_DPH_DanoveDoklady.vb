@@ -4,7 +4,7 @@ Imports Core.Printing
 Imports Core.Printing.Enums
 Imports Core.CoreOld
 Imports Core.Setting
-Imports Core.Setting.Structures
+Imports Core.[Shared].Setting.Structures
 Imports Core.Ciselniky
 Imports Core.Setting.SettingForPrint
 

@@ -1,6 +1,6 @@
 Imports IxleZa.Controls
 Imports Core
-Imports Core.Setting.Structures
+Imports Core.[Shared].Setting.Structures
 
 Public Class Tisk_DPH_DanovePriznani
     ''' <summary>

@@ -119,7 +119,7 @@ Public Class Tisk_DPH_SouhrnneHlaseni
             pdh = Nothing
 
         Catch
-            UI.MsgboxTranslated(Err.Description)
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description)
         End Try
 
     End Sub
@@ -220,7 +220,7 @@ Public Class Tisk_DPH_SouhrnneHlaseni
             ' Passes the printer's display text here, while Print passes its DataValue.
             Call Printing.Print.NahledTisk(CboDokument.SelectedItem.DataValue, iID, , , , , CboTiskarna.SelectedItem.DisplayText)
         Catch
-            UI.MsgboxTranslated(Err.Description)
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description)
         End Try
 
     End Sub

@@ -103,7 +103,7 @@ Public Class Tisk_HlavniUcetniKniha
                 BtnTisk.Enabled = True
                 BtnSeting.Enabled = True
             End If
-            Dim dSetting As Core.Setting.Structures.PrintDocumentSetting
+            Dim dSetting As Core.[Shared].Setting.Structures.PrintDocumentSetting
             dSetting = Core.Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
 
             ' Copies and printer follow the stored settings of the chosen document.

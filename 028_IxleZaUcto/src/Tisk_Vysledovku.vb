@@ -48,7 +48,7 @@ Public Class Tisk_Vysledovku
         Try
             ' Any failure here, such as no selected template, leaves copies, printer, quality and
             ' source as they were.
-            Dim tmpSeting As Core.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue)
+            Dim tmpSeting As Core.[Shared].Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue)
 
             Me.nm_Kopie.Value = tmpSeting.Copies
             Set_Printer(tmpSeting.Printer)

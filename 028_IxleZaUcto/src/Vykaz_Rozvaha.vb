@@ -210,7 +210,7 @@ Public Class Vykaz_Rozvaha
             Case "Export"
                 DataExporter.ExportGrid(Grd)
             Case "Print"
-                Dim t As New Tisk_Rozvaha
+                Dim t As New Tisk_Vysledovku
                 ' The print form receives the report ID through Tag. It is loaded before
                 ' ShowDialog, so it opens already filled.
                 t.Tag = iIDVykaz

@@ -12,7 +12,7 @@ Public Class ctlA5Prehled
     Private iIDKh As Integer
 #End Region
 #Region "Events"
-    Event Prerazeni(ByVal ID_Doklad As Integer, ByVal sekce As Core.Enums.Sekce)
+    Event Prerazeni(ByVal ID_Doklad As Integer, ByVal sekce As Sekce)
 #End Region
 #Region "Properties"
     Public Property IDKh() As Integer

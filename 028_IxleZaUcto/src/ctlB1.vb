@@ -30,7 +30,7 @@ Public Class ctlB1
 
 
 #Region "Ostatni"
-    Public Event Prerazeni(ByVal ID_Doklad As Integer, ByVal sekce As Enums.Sekce)
+    Public Event Prerazeni(ByVal ID_Doklad As Integer, ByVal sekce As Sekce)
 #End Region
 
 #End Region
@@ -65,7 +65,7 @@ Public Class ctlB1
     ''' and sends the inserts in batches. The query does not look at rows already in the statement,
     ''' so running it again for the same period inserts the same documents again.
     ''' </summary>
-    Public Function LoadItems(ByVal DateFrom As DateTime, ByVal DateTo As DateTime) As Boolean
+    Public Function LoadItems(ByVal DateFrom As Date, ByVal DateTo As Date) As Boolean
 
         ' The filter on a_Ciselnik_CIS_SkupinyStatu.ID = 1 sits in the WHERE clause, so contacts
         ' with no state or no state group are left out, even though the joins are left joins. Only

@@ -22,7 +22,7 @@ Partial Class ctlB2
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim PagingInfo1 As IxleZa.Ucto.Core.IxleZaGrid.PagingInfo = New IxleZa.Ucto.Core.IxleZaGrid.PagingInfo()
+        Dim PagingInfo1 As Core.IxleZaGrid.PagingInfo = New Core.IxleZaGrid.PagingInfo()
         Dim UltraToolbar1 As Infragistics.Win.UltraWinToolbars.UltraToolbar = New Infragistics.Win.UltraWinToolbars.UltraToolbar("Tools")
         Dim ButtonTool1 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("Edit")
         Dim ButtonTool2 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("Export")
@@ -63,14 +63,14 @@ Partial Class ctlB2
         Dim Appearance10 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel1_Fill_Panel = New Infragistics.Win.Misc.UltraPanel()
-        Me.GrdB2 = New IxleZa.Ucto.Core.IxleZaGrid()
-        Me.AxGridInfo4 = New IxleZa.Ucto.Core.AXGridInfo()
+        Me.GrdB2 = New Core.IxleZaGrid()
+        Me.AxGridInfo4 = New Core.AXGridInfo()
         Me._Panel1_Toolbars_Dock_Area_Left = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me.TMB2 = New Ixleza.Controls.IToolbar()
         Me._Panel1_Toolbars_Dock_Area_Right = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me._Panel1_Toolbars_Dock_Area_Bottom = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me._Panel1_Toolbars_Dock_Area_Top = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
-        Me.IxlezaCaptionNV = New IxleZa.Ucto.Core.IxlezaCaptionSublist()
+        Me.IxlezaCaptionNV = New Core.IxlezaCaptionSublist()
         Me.Panel1.SuspendLayout()
         Me.Panel1_Fill_Panel.ClientArea.SuspendLayout()
         Me.Panel1_Fill_Panel.SuspendLayout()
@@ -142,7 +142,7 @@ Partial Class ctlB2
         PagingInfo1.Rows = 0
         Me.GrdB2.Pager = PagingInfo1
         Me.GrdB2.PagerEnabled = False
-        Me.GrdB2.ProgressIndicator = IxleZa.Ucto.Core.IxleZaGrid.ProgressIndicatorType.Timer
+        Me.GrdB2.ProgressIndicator = Core.IxleZaGrid.ProgressIndicatorType.Timer
         Me.GrdB2.RowIndicatorCondition_Black = -1
         Me.GrdB2.RowIndicatorCondition_Blue = -1
         Me.GrdB2.RowIndicatorCondition_BlueDark = -1
@@ -294,7 +294,7 @@ Partial Class ctlB2
         'IxlezaCaptionNV
         '
         Me.IxlezaCaptionNV.AutoSearch = False
-        Me.IxlezaCaptionNV.DefaultSearchMode = IxleZa.Ucto.Core.Enums.MetodaHledani.Obsahuje
+        Me.IxlezaCaptionNV.DefaultSearchMode = Core.Enums.MetodaHledani.Obsahuje
         Me.IxlezaCaptionNV.Dock = System.Windows.Forms.DockStyle.Top
         Me.IxlezaCaptionNV.Location = New System.Drawing.Point(0, 0)
         Me.IxlezaCaptionNV.Name = "IxlezaCaptionNV"
@@ -325,11 +325,11 @@ Partial Class ctlB2
     Friend WithEvents TMB2 As Ixleza.Controls.IToolbar
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Panel1_Fill_Panel As Infragistics.Win.Misc.UltraPanel
-    Public WithEvents GrdB2 As IxleZa.Ucto.Core.IxleZaGrid
+    Public WithEvents GrdB2 As Core.IxleZaGrid
     Friend WithEvents _Panel1_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _Panel1_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _Panel1_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _Panel1_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
-    Friend WithEvents IxlezaCaptionNV As IxleZa.Ucto.Core.IxlezaCaptionSublist
-    Friend WithEvents AxGridInfo4 As IxleZa.Ucto.Core.AXGridInfo
+    Friend WithEvents IxlezaCaptionNV As Core.IxlezaCaptionSublist
+    Friend WithEvents AxGridInfo4 As Core.AXGridInfo
 End Class

@@ -4,7 +4,7 @@ Imports Infragistics.Win.UltraWinToolbars
 Imports System.Data.SqlClient
 Imports System.Text.RegularExpressions
 Imports Ixleza.Controls
-Imports IxleZa.Ucto.Core.NETCore
+Imports Core.NETCore
 Imports Infragistics.Win
 
 ''' <summary>

@@ -1,11 +1,10 @@
 Imports Ixleza.Controls
 Imports Core
 Imports Core.DataSource
-Imports IxleZa.Core
 Imports System.Data.SqlClient
 Imports Core.NETCore
 Imports Core.NETCore.UI
-Imports IxleZa.Core.Enums
+Imports Core.Enums
 Imports Infragistics.Win.UltraWinGrid
 
 Public Class ctlB3Prehled

@@ -15,7 +15,7 @@ Partial Public Class frmKontrolniHlaseni
             Dim Od As String = "1/" & Mesic & "/" & Rok & " 00:00:00 "
             ' DaysInMonth throws when Mesic is outside 1 to 12, so Mesic must be a real month
             ' whenever Rok is not -1.
-            Dim Do_ As String = DateTime.DaysInMonth(Rok, Mesic) & "/" & Mesic & "/" & (Rok) & " 23:59:59 "
+            Dim Do_ As String = Date.DaysInMonth(Rok, Mesic) & "/" & Mesic & "/" & (Rok) & " 23:59:59 "
             ' Each section loads in turn, and the progress step is reported only after its load
             ' returns.
             CtlA1.LoadItems(Od, Do_)

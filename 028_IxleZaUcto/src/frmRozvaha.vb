@@ -291,7 +291,7 @@ Public Class frmRozvaha
                 Core.NETCore.Exporting.DataExporter.ExportGrid(Grd)
             Case "Print"
                 ' The report ID goes into Tag before Nacist, which is expected to read it.
-                Dim Tisk As New Tisk_Rozvaha
+                Dim Tisk As New Tisk_Vysledovku
 
                 Tisk.Tag = ResultGenerator.ID
                 Tisk.Nacist()

@@ -14,4 +14,16 @@ Public Class IxlezaSQLCommand
     Public Sub New(cmdText As String, connection As SqlConnection)
         MyBase.New(cmdText, connection)
     End Sub
+
+    ''' <summary>Druh prikazu, ktery casti predavaji ExecuteNonQuery (jako pocet opakovani: 0, jeden pokus).</summary>
+    Public Enum ExecuteType
+        Insert = 0
+        Update = 0
+        Delete = 0
+    End Enum
+
+    ''' <summary>Databaze, na kterou prikaz miri; vse je jedna databaze (jako pocet opakovani: 0).</summary>
+    Public Enum enumDatabases
+        CommonDB = 0
+    End Enum
 End Class

@@ -25,6 +25,13 @@ Public Class Translator
     ''' Vyraz T-SQL s nazvem posledni akce ukolu (NETCore.Project.Enums.TasktStates) podle hodnoty
     ''' vyrazu Column, pojmenovany Alias.
     ''' </summary>
+    Public Shared Function TSQLYesNo(ByVal Column As String, ByVal [Alias] As String) As String
+        Return "CASE WHEN isnull(" & Column & ",0)<>0 THEN N'Ano' ELSE N'Ne' END as " & [Alias]
+    End Function
+
+    ''' <summary>
+    ''' Vyraz T-SQL s textem Ano/Ne podle priznaku Column, pojmenovany Alias (viz TSQLYesNo).
+    ''' </summary>
     Public Shared Function TSQLProjectItemStates(ByVal Column As String, ByVal [Alias] As String) As String
         Return "CASE " & Column & " WHEN 1 THEN N'Nový' WHEN 2 THEN N'Požadavek' WHEN 3 THEN N'Platba potvrzena' " &
                "WHEN 4 THEN N'Přislíbena podpora' WHEN 5 THEN N'Čeká na podporu' WHEN 6 THEN N'Schváleno' WHEN 7 THEN N'Změněno' ELSE N'' END as " & [Alias]

@@ -114,6 +114,7 @@ Namespace Infragistics.Win.UltraWinGrid
 #Region "Layout"
     ''' <summary>Settings for all bands, kept and applied to the DataGridView where it has a like member.</summary>
     Public Class UltraGridOverride
+        Public Property GroupByRowDescriptionMask As String
         Public Property AllowAddNew As AllowAddNew
         Public Property AllowColMoving As AllowColMoving
         Public Property AllowColSwapping As AllowColSwapping
@@ -400,6 +401,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
 #Region "Bands and columns"
     Public Class UltraGridBand
+        Public Property CardSettings As New CardSettings
         Public Property AutoPreviewMaxLines As Integer
         Public Property AutoPreviewEnabled As Boolean
         Public Property AutoPreviewField As String = ""
@@ -461,6 +463,9 @@ Namespace Infragistics.Win.UltraWinGrid
             If Not Contains(col) Then MyBase.Add(col)
             ApplySort()
             Return col
+        End Function
+        Public Overloads Function Add(column As UltraGridColumn, descending As Boolean, groupBy As Boolean) As UltraGridColumn
+            Return Add(column.Key, descending, groupBy)
         End Function
         Public Shadows Sub Clear()
             MyBase.Clear()
@@ -560,6 +565,7 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class RowLayoutColumnInfo
+        Public Property AllowCellSizing As RowLayoutSizing
         Public Property OriginX As Integer
         Public Property OriginY As Integer
         Public Property SpanX As Integer
@@ -635,6 +641,18 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property AllowGroupBy As DefaultableBoolean
         Public Property CellClickAction As CellClickAction
         Public Property TabStop As Boolean = True
+        Public Property HiddenWhenGroupBy As DefaultableBoolean
+        Private _formatInfo As IFormatProvider
+        ''' <summary>Culture (or other format provider) the column's cells are formatted with.</summary>
+        Public Property FormatInfo As IFormatProvider
+            Get
+                Return _formatInfo
+            End Get
+            Set(value As IFormatProvider)
+                _formatInfo = value
+                Apply()
+            End Set
+        End Property
         Private ReadOnly _cellApp As New Appearance
         Public Property CellAppearance As Appearance
             Get
@@ -695,6 +713,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Shown.Visible = Not _hidden
             If _width >= 0 Then Shown.Width = Math.Max(2, _width)
             Shown.DefaultCellStyle.Format = _format
+            If _formatInfo IsNot Nothing Then Shown.DefaultCellStyle.FormatProvider = _formatInfo
             Shown.ReadOnly = (_activation <> Activation.AllowEdit)
             Shown.HeaderText = Header.Caption
             _cellApp.ApplyTo(Shown.DefaultCellStyle)
@@ -1014,6 +1033,15 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
             Set(value As Integer)
                 Shown.Height = value
+            End Set
+        End Property
+        ''' <summary>Appearance of the row's cells: the row's Appearance.</summary>
+        Public Property CellAppearance As Appearance
+            Get
+                Return Appearance
+            End Get
+            Set(value As Appearance)
+                Appearance = value
             End Set
         End Property
         Private _app As Appearance
@@ -1405,6 +1433,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event BeforeSelectChange As EventHandler(Of BeforeSelectChangeEventArgs)
         Public Event AfterRowRegionScroll As EventHandler(Of RowScrollRegionEventArgs)
         Public Event MouseEnterElement As EventHandler(Of UIElementEventArgs)
+        Public Event InitializeGroupByRow As EventHandler(Of InitializeGroupByRowEventArgs)
 
         Private ReadOnly _rowMap As New Dictionary(Of DataGridViewRow, UltraGridRow)
         ''' <summary>

@@ -23,3 +23,16 @@ Namespace Infragistics.Win.UltraWinGrid
         End Function
     End Class
 End Namespace
+
+Namespace Infragistics.Win.UltraWinGrid
+    ''' <summary>How a band in card view sizes its cards (the stand-in shows rows, not cards).</summary>
+    Public Enum CardStyle
+        MergedLabels = 0
+        StandardLabels = 1
+        VariableHeight = 2
+        Compressed = 3
+    End Enum
+    Public Class CardSettings
+        Public Property Style As CardStyle
+    End Class
+End Namespace

@@ -947,6 +947,10 @@ Namespace Infragistics.Win.UltraActivityIndicator
         Public Sub Start()
             AnimationEnabled = True
         End Sub
+        ''' <summary>Starts the animation; the argument (reset the marquee first) changes nothing here.</summary>
+        Public Sub Start(reset As Boolean)
+            Start()
+        End Sub
         Public Sub [Stop]()
             AnimationEnabled = False
         End Sub

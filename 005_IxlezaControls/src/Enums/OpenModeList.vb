@@ -9,5 +9,11 @@ Namespace Enums
         [New] = _New
         Insert_New_Row = _New
         Update = _Edit
+        Add = _New
+        NewT = _New
+        NewRecord = _New
+        Edit = _Edit
+        EditT = _Edit
+        EditRecord = _Edit
     End Enum
 End Namespace

@@ -11,6 +11,7 @@ Partial Public Class CoreOld
         ByCode = 2
         ' Jmena, ktera casti pouzivaji pro tytez hodnoty.
         stNone = None
+        ZadnyTyp = None
         stText = [Default]
         Text = [Default]
         _NA = None
@@ -21,6 +22,7 @@ Partial Public Class CoreOld
         Ascending = 1
         Descending = 2
         soAscending = Ascending
+        Vzestupne = Ascending
         soDescending = Descending
     End Enum
 End Class

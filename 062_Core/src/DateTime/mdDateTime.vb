@@ -4,6 +4,13 @@ Namespace DateTime
 ''' </summary>
 Public Module mdDateTime
 
+    ''' <summary>True, kdyz hodnota je platne datum (ne prazdna, ne Nothing).</summary>
+    Public Function IsDateTime(ByVal Value As Object) As Boolean
+        If Value Is Nothing OrElse IsDBNull(Value) Then Return False
+        If Not IsDate(Value) Then Return False
+        Return CDate(Value) <> Date.MinValue
+    End Function
+
     ''' <summary>True, kdyz na den a mesic datumu pripada svatek ze seznamu svatku.</summary>
     Public Function JeSvatek(ByVal Datum As Date) As Boolean
         Return GetSvatek(Datum) IsNot Nothing

@@ -10,5 +10,8 @@ Public Enum SystemState
     Runtime = AP_WORKING
     ''' <summary>Jadro je pripravene (po prihlaseni), jako AP_WORKING.</summary>
     Initialized = AP_WORKING
+    ''' <summary>Edice programu, na kterou se ptaji casti (ucetnictvi); zde bezi plna verze NET.</summary>
+    NET = 10
+    Lite = 11
 End Enum
 End Namespace

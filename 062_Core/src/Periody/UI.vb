@@ -26,6 +26,18 @@ Public Class UI
     End Sub
 
     ''' <summary>
+    ''' Naplni combo ctvrtletimi 1..4 a vybere ctvrtleti Vybrany (S PrazdnaPolozka polozka 0 na zacatku).
+    ''' </summary>
+    Public Shared Sub SeznamCtvrtleti(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Vybrany As Integer, Optional ByVal PrazdnaPolozka As Boolean = False)
+        Cbo.Items.Clear()
+        If PrazdnaPolozka Then Cbo.Items.Add(0, "")
+        For Ctvrtleti As Integer = 1 To 4
+            Cbo.Items.Add(Ctvrtleti, Ctvrtleti & ". čtvrtletí")
+        Next
+        Cbo.Value = Vybrany
+    End Sub
+
+    ''' <summary>
     ''' Naplni combo mesici 1..12 a vybere mesic Vybrany. S NazvyMesicu je textem nazev mesice
     ''' (leden, unor ...), jinak jeho cislo. S PrazdnaPolozka je na zacatku polozka s hodnotou 0.
     ''' </summary>

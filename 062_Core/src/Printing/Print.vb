@@ -14,7 +14,7 @@ Public Module Print
     ''' kopii, kvalitu a zdroj papiru; uloha patri prihlasenemu uzivateli a jeho stredisku.
     ''' Vraci True, kdyz je uloha ve fronte; s NEtisknout se netiskne nic.
     ''' </summary>
-    Public Function Print(ByVal DocID As Integer, ByVal DocName As String, ByVal Qry As String, Optional ByVal Qry2 As String = "", Optional ByVal Qry3 As String = "", Optional ByVal Qry4 As String = "", Optional ByVal Qry5 As String = "", Optional ByVal UserName As String = "", Optional ByVal Printer As String = "", Optional ByVal Copies As Integer = 1, Optional ByVal Quality As String = "", Optional ByVal PaperSource As String = "", Optional ByVal UseTCPServer As PrinterUseTCPServer = PrinterUseTCPServer.Default) As Boolean
+    Public Function Print(ByVal DocID As Integer, Optional ByVal DocName As String = "", Optional ByVal Qry As String = "", Optional ByVal Qry2 As String = "", Optional ByVal Qry3 As String = "", Optional ByVal Qry4 As String = "", Optional ByVal Qry5 As String = "", Optional ByVal UserName As String = "", Optional ByVal Printer As String = "", Optional ByVal Copies As Integer = 1, Optional ByVal Quality As String = "", Optional ByVal PaperSource As String = "", Optional ByVal UseTCPServer As PrinterUseTCPServer = PrinterUseTCPServer.Default) As Boolean
         If UseTCPServer = PrinterUseTCPServer.NEtisknout Then Return False
         If Printer = UI.PrintServerName Then Printer = ""
         Dim Session = Global.Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo

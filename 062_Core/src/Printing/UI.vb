@@ -13,7 +13,7 @@ Public Module UI
     ''' na zacatek polozku -1 &lt;Globální nastavení&gt;. Vybere tiskopis Selected; kdyz neni v
     ''' seznamu, vybere se s SelectFirst prvni polozka.
     ''' </summary>
-    Public Sub GetList_AvailableDocs(ByVal ID_Skupina As Integer, ByVal Combo As UltraComboEditor, ByVal Selected As Integer, Optional ByVal AddGlobal As Boolean = False, Optional ByVal SelectFirst As Boolean = True)
+    Public Sub GetList_AvailableDocs(ByVal ID_Skupina As Integer, ByVal Combo As UltraComboEditor, Optional ByVal Selected As Integer = -1, Optional ByVal AddGlobal As Boolean = False, Optional ByVal SelectFirst As Boolean = True)
         Combo.Items.Clear()
         If AddGlobal Then Combo.Items.Add(-1, "<Globální nastavení>")
         Dim cm As New SqlCommand("SELECT ID, Nazev FROM PRINT_Report with (nolock) WHERE ID_Skupina=@ID_Skupina ORDER BY SortIndex, ID", Global.Core.NETCore.Database.Connection)
@@ -56,6 +56,23 @@ Public Module UI
             Catch ex As Exception
             End Try
         End If
+        SelectByValue(Combo, Selected, True)
+    End Sub
+
+    ''' <summary>
+    ''' Naplni seznam tiskarnami nainstalovanymi v tomto pocitaci (bez tiskoveho serveru) a vybere
+    ''' Selected, jinak vychozi tiskarnu systemu.
+    ''' </summary>
+    Public Sub GetList_LocalPrinters(ByVal Combo As UltraComboEditor, Optional ByVal Selected As String = "")
+        Combo.Items.Clear()
+        Try
+            For Each p As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
+                Combo.Items.Add(p, p)
+            Next
+            If Trim(Selected & "").Length = 0 Then Selected = New System.Drawing.Printing.PrinterSettings().PrinterName
+        Catch ex As Exception
+            ' Bez tiskoveho systemu zustane seznam prazdny.
+        End Try
         SelectByValue(Combo, Selected, True)
     End Sub
 

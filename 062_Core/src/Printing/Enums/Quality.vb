@@ -11,6 +11,7 @@ Public Enum Quality
     Medium = 2
     LQ_600 = 3
     High = 4
+    Vysoke = High
     Mastering = 5
     Oboustanne = 6
 End Enum

@@ -1,0 +1,8 @@
+Namespace NETCore.Accounting.Enums
+''' <summary>
+''' K cemu se zapisy deniku (UCTO_Denik.ID_Doklad) vazi; FinancniCeny: doklad (DOKLADY.ID).
+''' </summary>
+Public Enum TypVazbyDeniku
+    FinancniCeny = 0
+End Enum
+End Namespace

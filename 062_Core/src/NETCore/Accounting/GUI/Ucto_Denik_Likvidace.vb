@@ -1,0 +1,27 @@
+Namespace NETCore.Accounting.GUI
+''' <summary>
+''' Likvidace dokladu: zapisy ucetniho deniku (UCTO_Denik) dokladu ID.
+''' </summary>
+Public Class Ucto_Denik_Likvidace
+    Inherits UserControl
+
+    Public WithEvents Grd As New Core.IxleZaGrid With {.Dock = DockStyle.Fill}
+
+    Public Sub New()
+        Controls.Add(Grd)
+    End Sub
+
+    Protected Overridable Function Dotaz() As String
+        Return "SELECT ID, Datum, Text, UCT_MD, UCT_DL, Castka FROM UCTO_Denik WHERE ID_Doklad=@ID ORDER BY Datum, ID"
+    End Function
+
+    Public Sub Nacist(ByVal ID As Integer, ByVal Typ As Enums.TypVazbyDeniku)
+        Dim t As New DataTable
+        Dim a As New SqlDataAdapter(Dotaz(), NETCore.Database.Connection)
+        a.SelectCommand.Parameters.AddWithValue("@ID", ID)
+        a.Fill(t)
+        NETCore.Database.Close(a)
+        Grd.DataSource = t
+    End Sub
+End Class
+End Namespace

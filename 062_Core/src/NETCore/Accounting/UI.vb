@@ -1,0 +1,73 @@
+Namespace NETCore.Accounting
+''' <summary>
+''' Rucni zapis do deniku ucetnich operaci (UCTO_Denik): datum, ucet MD a DAL z uctove osnovy,
+''' castka a text. Ucet se uklada jako UCT_MD "000-000-cislo-000" a cislo (UCT_MD_Raw), castka na
+''' obe strany.
+''' </summary>
+Public Class UI
+
+    ''' <summary>Novy zapis; vraci jeho ID, po Storno 0.</summary>
+    Public Shared Function Add() As Integer
+        Return Dialog(-1)
+    End Function
+
+    ''' <summary>Uprava zapisu ID; vraci ID, po Storno (nebo kdyz zapis neni) 0.</summary>
+    Public Shared Function Edit(ByVal ID As Integer) As Integer
+        Return Dialog(ID)
+    End Function
+
+    Private Shared Function Dialog(ByVal ID As Integer) As Integer
+        Dim r As DataRow = Nothing
+        If ID > 0 Then
+            Dim t As DataTable = Tabulka("SELECT * FROM UCTO_Denik WHERE ID=@P0", ID)
+            If t.Rows.Count = 0 Then Return 0
+            r = t.Rows(0)
+        End If
+        Dim Ucty As New Dictionary(Of Integer, String)
+        Dim Cisla As New Dictionary(Of Integer, String)
+        For Each u As DataRow In Tabulka("SELECT ID, Cislo, Nazev FROM UCTO_Predkontace ORDER BY Cislo").Rows
+            Ucty(CInt(u("ID"))) = Trim(u("Cislo") & "") & " " & Trim(u("Nazev") & "")
+            Cisla(CInt(u("ID"))) = Trim(u("Cislo") & "")
+        Next
+        Dim IDUctu = Function(Sloupec As String) As Object
+                         If r Is Nothing Then Return Nothing
+                         Return Cisla.FirstOrDefault(Function(p) p.Value = Trim(r(Sloupec) & "")).Key
+                     End Function
+        Using f As New FrmUpravaZaznamu(If(ID > 0, "Zápis deníku", "Nový zápis deníku"))
+            f.PridatDatum("Datum", "Datum", If(r Is Nothing, Now.Date, r("Datum")))
+            f.PridatVyber("MD", "Účet MD", Ucty, IDUctu("UCT_MD_Raw"))
+            f.PridatVyber("DL", "Účet DAL", Ucty, IDUctu("UCT_DL_Raw"))
+            f.PridatCislo("Castka", "Částka", If(r Is Nothing, 0, r("UCT_MD_Castka")), 2)
+            f.PridatText("Text", "Text", If(r Is Nothing, "", r("Text")), 255)
+            f.Kontrola = Function(d)
+                             If CInt(d.Hodnota("MD")) < 0 OrElse CInt(d.Hodnota("DL")) < 0 Then Return "Vyberte účty MD a DAL."
+                             If CDec(d.Hodnota("Castka")) = 0 Then Return "Částka je povinná."
+                             Return ""
+                         End Function
+            If Not f.Potvrdit() Then Return 0
+            Dim MD As String = Cisla(CInt(f.Hodnota("MD"))), DL As String = Cisla(CInt(f.Hodnota("DL")))
+            Dim Hodnoty As Object() = {f.Hodnota("Datum"), "000-000-" & MD & "-000", MD, "000-000-" & DL & "-000", DL, f.Hodnota("Castka"), f.Hodnota("Text"), CurrentConnection.mdCurrent.User.ID, ID}
+            If ID > 0 Then
+                Tabulka("UPDATE UCTO_Denik SET Datum=@P0, UCT_MD=@P1, UCT_MD_Raw=@P2, UCT_DL=@P3, UCT_DL_Raw=@P4, UCT_MD_Castka=@P5, UCT_DL_Castka=@P5, Castka=@P5, Text=@P6 WHERE ID=@P8", Hodnoty)
+                Return ID
+            End If
+            Return CInt(Tabulka("INSERT INTO UCTO_Denik (Datum, UCT_MD, UCT_MD_Raw, UCT_DL, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka, Castka, Text, UD_Uzivatel, Datum_Vyhotoveni, PocitatvPocatecnimStavu) " &
+                                "VALUES (@P0, @P1, @P2, @P3, @P4, @P5, @P5, @P5, @P6, @P7, getdate(), 0); SELECT SCOPE_IDENTITY() AS ID", Hodnoty).Rows(0)(0))
+        End Using
+    End Function
+
+    Private Shared Function Tabulka(ByVal SQL As String, ParamArray Hodnoty As Object()) As DataTable
+        Dim t As New DataTable
+        Dim a As New SqlDataAdapter(SQL, Database.Connection)
+        For i As Integer = 0 To Hodnoty.Length - 1
+            a.SelectCommand.Parameters.AddWithValue("@P" & i, If(Hodnoty(i), DBNull.Value))
+        Next
+        Try
+            a.Fill(t)
+        Finally
+            Database.Close(a)
+        End Try
+        Return t
+    End Function
+End Class
+End Namespace

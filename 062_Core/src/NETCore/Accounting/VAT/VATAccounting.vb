@@ -1,0 +1,37 @@
+Namespace NETCore.Accounting.VAT
+''' <summary>
+''' Denik DPH (UCTO_DPH): preuctovani dokladu (datum podle dokladu, dan podle sazby) a denni kurz
+''' zapisu v cizi mene za obdobi.
+''' </summary>
+Public Class VATAccounting
+
+    ''' <summary>Neuzamcene zapisy DPH dokladu dostanou datum dokladu a dan zaklad * sazba / 100.</summary>
+    Public Shared Sub PreuctovatDoklad(ByVal ID As Integer)
+        Prikaz("UPDATE UCTO_DPH SET Datum=isnull((SELECT Datum FROM DOKLADY WHERE ID=@P0), UCTO_DPH.Datum), " &
+               "Dan=round(Zaklad * isnull((SELECT Sazba FROM UCTO_DPH_CIS_Sazby S WHERE S.ID=UCTO_DPH.ID_Sazba), 0) / 100, 2) " &
+               "WHERE ID_Doklad=@P0 AND isnull(Uzamceno,0)=0", ID)
+    End Sub
+
+    Public Shared Sub PreuctovatZalohuDPHDoklad(ByVal ID As Integer)
+        PreuctovatDoklad(ID)
+    End Sub
+
+    ''' <summary>Zapisy DPH za mesic dostanou kurz sve meny platny k datu zapisu (KURZY_Listek).</summary>
+    Public Shared Sub AktualizovatDenniKurzProDPH(ByVal Rok As Integer, ByVal Mesic As Integer)
+        Prikaz("UPDATE UCTO_DPH SET Kurz=isnull((SELECT TOP 1 K.Kurz FROM KURZY_Listek K WHERE K.ID_Mena=UCTO_DPH.ID_Mena AND K.Datum<=UCTO_DPH.Datum ORDER BY K.Datum DESC), Kurz) " &
+               "WHERE year(Datum)=@P0 AND month(Datum)=@P1 AND isnull(Uzamceno,0)=0", Rok, Mesic)
+    End Sub
+
+    Private Shared Sub Prikaz(ByVal SQL As String, ParamArray Hodnoty As Object())
+        Dim cm As New SqlCommand(SQL, Database.Connection)
+        Try
+            For i As Integer = 0 To Hodnoty.Length - 1
+                cm.Parameters.AddWithValue("@P" & i, Hodnoty(i))
+            Next
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+End Class
+End Namespace

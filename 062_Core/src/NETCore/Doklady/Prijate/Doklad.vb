@@ -1,0 +1,18 @@
+Namespace NETCore.Doklady.Prijate
+''' <summary>
+''' Drzi rozhrani, ktere pri startu preda MapClasses (SetNew), a vraci ho (GetNew).
+''' </summary>
+Public Class Doklad
+    Private Shared iInterface As IxlezaInterface_Doklady = Nothing
+
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Doklady)
+        iInterface = Value
+    End Sub
+
+    Public Shared ReadOnly Property GetNew As IxlezaInterface_Doklady
+        Get
+            Return iInterface
+        End Get
+    End Property
+End Class
+End Namespace

@@ -1,0 +1,34 @@
+Namespace NETCore.Partneri.Dodavatel.OnLine
+''' <summary>
+''' On-line sluzby dodavatelu (dostupnost a objednavky u dodavatele, SYSTEM_Kontakty.OnlineWSType).
+''' </summary>
+Public Enum Suppliers
+    None = 0
+    aci = 2
+    motoprofil = 3
+    polcar = 4
+    gallenex = 5
+    geparts = 6
+End Enum
+
+''' <summary>Volba on-line sluzby dodavatele a jeji nastaveni.</summary>
+Public Class UI
+
+    Public Shared Sub GetList(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Suppliers)
+        Cbo.Items.Clear()
+        For Each s As Suppliers In [Enum].GetValues(GetType(Suppliers))
+            Cbo.Items.Add(CInt(s), If(s = Suppliers.None, Ixleza.Controls.TSaver.TranslateObject("<nenastaveno>"), s.ToString))
+        Next
+        Cbo.Value = CInt(Selected)
+    End Sub
+
+    ''' <summary>
+    ''' Nastaveni pripojeni ke sluzbe dodavatele: sluzby dodavatelu jsou vnejsi servery, ktere
+    ''' tato instalace nema; okno to oznami.
+    ''' </summary>
+    Public Shared Sub ShowConfig(ByVal Supplier As Suppliers, ByVal IDPartner As Integer, ByVal IDStredisko As Integer)
+        Ixleza.Controls.UI.MsgboxTranslated(Ixleza.Controls.TSaver.TranslateObject("On-line služba dodavatele není v této instalaci k dispozici.") & " (" & Supplier.ToString & ")", MsgBoxStyle.Information, Nothing, "")
+    End Sub
+
+End Class
+End Namespace
