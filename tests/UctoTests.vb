@@ -105,4 +105,62 @@ Public Class UctoTests
             Assert.Equal("Faktura test", R.Cells("PopisPolozky").Value & "")
         End Using
     End Sub
+
+    <Fact>
+    Public Sub UCTO_DENIK_SUMY_EntriesOfOneDayAndAccountsAreSummedIntoOneRow()
+        Using F = Open(New FrmDenikUcetnichOperaci_sumy)
+            WithDialog(Sub() ClickTool(F, "Nová"), Zapis(Now.Date, "311901", "604901", 1000D, "Faktura 1"))
+            WithDialog(Sub() ClickTool(F, "Nová"), Zapis(Now.Date, "311901", "604901", 500D, "Faktura 2"))
+            WithDialog(Sub() ClickTool(F, "Nová"), Zapis(Now.Date, "604901", "311901", 200D, "Dobropis"))
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Dim R = Rows(Grd).Single(Function(x) x.Cells("UCT_MD").Value & "" = "311901")
+            Assert.Equal(1500D, CDec(R.Cells("UCT_MD_Castka").Value))
+            Assert.Equal(200D, CDec(Rows(Grd).Single(Function(x) x.Cells("UCT_MD").Value & "" = "604901").Cells("UCT_DL_Castka").Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_KONTROLADOKLADU_ADocumentsEntriesAndBalancesShowOnSelection()
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, ID_Kontakt) VALUES ('FV-UCTO-1', getdate(), -5); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("INSERT INTO UCTO_Denik (ID_Doklad, Datum, UCT_MD, UCT_MD_Raw, UCT_DL, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka, Castka, Text) VALUES " &
+                  "(@ID, getdate(), '000-000-311901-000', '311901', '000-000-604901-000', '604901', 800, 800, 800, N'Tržba'), " &
+                  "(@ID, getdate(), '000-000-311901-000', '311901', '000-000-604901-000', '604901', 200, 200, 200, N'Doprava')", Doklad)
+            Using F = Open(New FrmKontrolaUctovani)
+                Dim Seznam = Find(Of Core.Seznam_Doklady)(F, "Seznam_Doklady1")
+                Rows(Seznam.Grd).Single(Function(x) CInt(x.Cells("ID").Value) = Doklad).Selected = True
+                Application.DoEvents()
+                Dim Likvidace = Find(Of Core.NETCore.Accounting.GUI.Ucto_Denik_Likvidace)(F, "Ucto_Denik_Likvidace1")
+                Assert.Equal({"Doprava", "Tržba"}, Rows(Likvidace.Grd).Select(Function(x) x.Cells("Text").Value & "").OrderBy(Function(x) x).ToArray())
+                Dim Zustatky = Find(Of Core.NETCore.Accounting.GUI.Ucto_Denik_Zustatky)(F, "Ucto_Denik_Zustatky1")
+                Assert.Equal(1000D, CDec(Rows(Zustatky.Grd).Single(Function(x) x.Cells("Ucet").Value & "" = "311901").Cells("Zustatek").Value))
+                Assert.Equal(-1000D, CDec(Rows(Zustatky.Grd).Single(Function(x) x.Cells("Ucet").Value & "" = "604901").Cells("Zustatek").Value))
+            End Using
+        Finally
+            Value("DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_NASTROJE_RepostingAPeriodsReceivedDocumentsRefreshesTheirEntries()
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, ID_TypDokladu, ID_DruhDokladu, UCT_Mesic, UCT_Rok) VALUES ('FP-UCTO-1', '20260305', 1, 1, 3, 2026); SELECT SCOPE_IDENTITY()"))
+        Try
+            ' The entry's bare account numbers and date are stale; the locked one stays as it is.
+            Value("INSERT INTO UCTO_Denik (ID_Doklad, Datum, UCT_MD, UCT_MD_Raw, UCT_DL, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka, Text) VALUES " &
+                  "(@ID, '20260301', '000-000-311901-000', '311000', '000-000-604901-000', '604000', 100, 100, N'Otevřený'), " &
+                  "(@ID, '20260301', '000-000-311901-000', '311000', '000-000-604901-000', '604000', 100, 100, N'Uzamčený')", Doklad)
+            Value("UPDATE UCTO_Denik SET Uzamceno=1 WHERE ID_Doklad=@ID AND Text=N'Uzamčený'", Doklad)
+            Using F = Open(New frmNastroje)
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboRok").Value = 2026
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboMesic").Value = 3
+                Find(Of Ixleza.Controls.IStandardCheckBox)(F, "chkPrijateDoklady").Checked = True
+                Find(Of Ixleza.Controls.IStandardButton)(F, "BtnStart").PerformClick()
+                Application.DoEvents()
+            End Using
+            Assert.Equal("311901|604901|05.03.2026", Value("SELECT UCT_MD_Raw + '|' + UCT_DL_Raw + '|' + convert(varchar(10), Datum, 104) FROM UCTO_Denik WHERE ID_Doklad=@ID AND Text=N'Otevřený'", Doklad))
+            Assert.Equal("311000|01.03.2026", Value("SELECT UCT_MD_Raw + '|' + convert(varchar(10), Datum, 104) FROM UCTO_Denik WHERE ID_Doklad=@ID AND Text=N'Uzamčený'", Doklad))
+        Finally
+            Value("DELETE FROM UCTO_Denik WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+        End Try
+    End Sub
 End Class

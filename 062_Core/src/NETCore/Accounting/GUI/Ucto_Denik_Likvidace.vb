@@ -12,7 +12,7 @@ Public Class Ucto_Denik_Likvidace
     End Sub
 
     Protected Overridable Function Dotaz() As String
-        Return "SELECT ID, Datum, Text, UCT_MD, UCT_DL, Castka FROM UCTO_Denik WHERE ID_Doklad=@ID ORDER BY Datum, ID"
+        Return "SELECT ID, Datum, Text, UCT_MD_Raw AS UCT_MD, UCT_DL_Raw AS UCT_DL, UCT_MD_Castka AS Castka FROM UCTO_Denik WHERE ID_Doklad=@ID ORDER BY Datum, ID"
     End Function
 
     Public Sub Nacist(ByVal ID As Integer, ByVal Typ As Enums.TypVazbyDeniku)
