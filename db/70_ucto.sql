@@ -107,3 +107,91 @@ ALTER TABLE UCTO_DPH_Archiv ADD
     Kurz float NULL,
     ID_Mena int NULL
 GO
+
+-- Stock receipts and issues by period (PRIRUSTKY_SKLAD, UBYTKY_SKLAD): kinds of receipt and issue,
+-- the receipt's warehouse, centre, user and free supplier text, and each line's posting.
+CREATE TABLE DOKLADY_CIS_Druh_Prijmu (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL
+)
+GO
+CREATE TABLE DOKLADY_CIS_Druh_Vydeje (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL
+)
+GO
+ALTER TABLE DOKLADY_Prijemky ADD
+    ID_Sklad int NULL,
+    ID_Stredisko int NULL,
+    ID_Uzivatel int NULL,
+    Dodavatel_Text nvarchar(255) NULL,
+    ID_DruhPrijmu int NULL,
+    ID_DruhVydeje int NULL
+GO
+ALTER TABLE DOKLADY_Polozky ADD
+    Cena_MJ_Nakupni float NULL,
+    UCT_Ucet_PV_MD nvarchar(20) NULL,
+    UCT_Ucet_PV_DL nvarchar(20) NULL,
+    UCT_PV_IDDenik nvarchar(50) NULL
+GO
+-- Partners by name and products by group, as the stock lists join them.
+CREATE VIEW std_Kontakty AS
+SELECT SYSTEM_Kontakty.ID, SYSTEM_Kontakty.NazevFirmy AS Nazev_Firmy
+FROM SYSTEM_Kontakty
+GO
+CREATE VIEW std_Produkty AS
+SELECT SKLAD_Produkty.ID, SKLAD_Produkty.Kod_Zbozi, SKLAD_CIS_Nazvy.Nazev AS Nazev_Polozky
+FROM SKLAD_Produkty LEFT JOIN SKLAD_CIS_Nazvy ON SKLAD_CIS_Nazvy.ID = SKLAD_Produkty.ID_Nazev
+GO
+
+-- Intrastat reports (FLIntrastat): a month's report for imports (IDTyp 1) or exports (2), who
+-- compiled and sent it, and its items (invoice line, goods code, countries, weight, value).
+CREATE TABLE INTRASTAT_Report (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Rok int NULL,
+    Mesic int NULL,
+    IDTyp int NULL,
+    SestavenoDatum datetime NULL,
+    SestavenoIDUzivatel int NULL,
+    OdeslanoDatum datetime NULL,
+    OdeslanoIDUzivatel int NULL,
+    ContainsCorrectionsOutput int NULL,
+    ContainsCorrectionsInput int NULL
+)
+GO
+CREATE TABLE INTRASTAT_Report_Items (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDReport int NULL,
+    IDInvoice int NULL,
+    IDInvoiceItem int NULL,
+    Smer int NULL,
+    RowType nvarchar(10) NULL,
+    DIC nvarchar(20) NULL,
+    CloNo nvarchar(10) NULL,
+    StatSymbol nvarchar(10) NULL,
+    DestinationCountry nvarchar(10) NULL,
+    SourceCountry nvarchar(10) NULL,
+    DeliveryType nvarchar(10) NULL,
+    TransactionType int NULL,
+    TransportType int NULL,
+    ProductName nvarchar(255) NULL,
+    ProductQty float NULL,
+    ProductWeight float NULL,
+    TotalValue float NULL,
+    StatValue float NULL,
+    InterDesc1 nvarchar(255) NULL,
+    InterDesc2 nvarchar(255) NULL,
+    IDCurrency int NULL,
+    IDCurrencyInvoice int NULL,
+    ExRate float NULL
+)
+GO
+-- Intrastat code lists (delivery terms, kinds of transaction and transport, statistical signs).
+CREATE TABLE INTRASTAT_CIS_DeliveryTerms (Kod nvarchar(10) PRIMARY KEY, Nazev nvarchar(255) NULL)
+GO
+CREATE TABLE INTRASTAT_CIS_Transactions (Kod nvarchar(10) PRIMARY KEY, Nazev nvarchar(255) NULL)
+GO
+CREATE TABLE INTRASTAT_CIS_Transport (Kod nvarchar(10) PRIMARY KEY, Nazev nvarchar(255) NULL)
+GO
+CREATE TABLE INTRASTAT_CIS_StatSymbol (Kod nvarchar(20) PRIMARY KEY, Nazev nvarchar(255) NULL)
+GO

@@ -88,6 +88,26 @@ Public Class UctoTests
                End Sub
     End Function
 
+    ''' <summary>Runs Action, which asks whether to delete, and answers Yes.</summary>
+    Private Shared Sub Confirm(Action As Action)
+        Dim Answered As Boolean = False
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Answered Then Return
+                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible Then Continue For
+                                          Dim Yes = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse {"Yes", "Ano"}.Contains(b.Text.Replace("&", "")))
+                                          If Yes IsNot Nothing Then Answered = True : Yes.PerformClick()
+                                      Next
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+        Assert.True(Answered)
+        Application.DoEvents()
+    End Sub
+
     Private Shared Function Rows(Grd As UltraGrid) As List(Of UltraGridRow)
         Return Grd.Rows.Cast(Of UltraGridRow).ToList()
     End Function
@@ -161,6 +181,76 @@ Public Class UctoTests
             Assert.Equal("311000|01.03.2026", Value("SELECT UCT_MD_Raw + '|' + convert(varchar(10), Datum, 104) FROM UCTO_Denik WHERE ID_Doklad=@ID AND Text=N'Uzamčený'", Doklad))
         Finally
             Value("DELETE FROM UCTO_Denik WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+        End Try
+    End Sub
+    ''' <summary>A receipt (ID_Typ 1) or an issue (2) of today with one line of 4 pieces at 25.</summary>
+    Private Shared Function Pohyb(Typ As Integer, Cislo As String) As Integer
+        Dim ID = CInt(Value("INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, Cislo, Dodavatel_Text) VALUES (" & Typ & ", getdate(), '" & Cislo & "', N'Velkoobchod'); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO DOKLADY_Polozky (ID_Prijemka, Mnozstvi_Prijem, Mnozstvi_Vydej, Cena_MJ_Nakupni, UCT_Ucet_PV_MD, UCT_Ucet_PV_DL, UCT_PV_IDDenik) " &
+              "VALUES (@ID, 4, 4, 25, '000-000-132000-000', '000-000-321000-000', '15')", ID)
+        Return ID
+    End Function
+
+    <Fact>
+    Public Sub PRIRUSTKY_SKLAD_UBYTKY_SKLAD_ListTheLinesOfReceiptsAndIssues()
+        Dim Prijem = Pohyb(1, "PR-UCTO-1"), Vydej = Pohyb(2, "VY-UCTO-1")
+        Try
+            Using F = Open(New Seznam_Sklad_Prijmy)
+                Find(Of Ixleza.Controls.IStandardButton)(F, "BtnFind").PerformClick()
+                Application.DoEvents()
+                Dim R = Rows(Find(Of UltraGrid)(F, "Grd")).Single(Function(x) x.Cells("Cislo").Value & "" = "PR-UCTO-1")
+                Assert.Equal(100.0, CDbl(R.Cells("Cena_Celkem").Value))
+                Assert.Equal("132000", R.Cells("UCT_MD").Value & "")
+                Assert.Equal("ANO", R.Cells("Zauctovano").Value & "")
+                Assert.DoesNotContain(Rows(Find(Of UltraGrid)(F, "Grd")), Function(x) x.Cells("Cislo").Value & "" = "VY-UCTO-1")
+            End Using
+            Using F = Open(New Seznam_Sklad_Vydeje)
+                Find(Of Ixleza.Controls.IStandardButton)(F, "BtnSearch").PerformClick()
+                Application.DoEvents()
+                Dim R = Rows(Find(Of UltraGrid)(F, "Grd")).Single(Function(x) x.Cells("Cislo").Value & "" = "VY-UCTO-1")
+                Assert.Equal(100.0, CDbl(R.Cells("Cena_Celkem").Value))
+                Assert.Equal("321000", R.Cells("UCT_DL").Value & "")
+            End Using
+        Finally
+            Value("DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka IN (" & Prijem & ", " & Vydej & "); DELETE FROM DOKLADY_Prijemky WHERE ID IN (" & Prijem & ", " & Vydej & ")")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Intrastat_AReportCreatedForAMonthIsListedWithItsItemsAndDeleted()
+        Try
+            Using F = Open(New FLIntrastat)
+                Dim Created As Boolean = False
+                Using Tick As New Timer With {.Interval = 100}
+                    AddHandler Tick.Tick, Sub()
+                                              Dim Dlg = Application.OpenForms.OfType(Of FDIntrastatReportCreate).FirstOrDefault()
+                                              If Dlg Is Nothing OrElse Not Dlg.Visible OrElse Created Then Return
+                                              Created = True
+                                              Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cboRok").Value = 2025
+                                              Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cboMesic").Value = 11
+                                              Dlg.DialogResult = DialogResult.OK
+                                          End Sub
+                    Tick.Start()
+                    ClickTool(F, "Nový")
+                    Tick.Stop()
+                End Using
+                Dim ID = CInt(Value("SELECT ID FROM INTRASTAT_Report WHERE Rok=2025 AND Mesic=11 AND IDTyp=1"))
+                Value("INSERT INTO INTRASTAT_Report_Items (IDReport, ProductWeight, TotalValue) VALUES (@ID, 2.5, 1000), (@ID, 1.5, 500)", ID)
+                ClickTool(F, "Aktualizovat")
+                Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+                Dim R = Rows(Grd).Single(Function(x) CInt(x.Cells("ID").Value) = ID)
+                Assert.Equal(2, CInt(R.Cells("PocetPolozek").Value))
+                Assert.Equal(4.0, CDbl(R.Cells("CelkovaVaha").Value))
+                Assert.Equal("Dovoz", R.Cells("TypHlaseni").Value & "")
+                Grd.Selected.Rows.Clear()
+                R.Selected = True
+                Application.DoEvents()
+                Confirm(Sub() ClickTool(F, "Odstranit"))
+                Assert.Equal(0, CInt(Value("SELECT count(*) FROM INTRASTAT_Report_Items WHERE IDReport=@ID", ID)))
+                Assert.DoesNotContain(Rows(Grd), Function(x) CInt(x.Cells("ID").Value) = ID)
+            End Using
+        Finally
+            Value("DELETE FROM INTRASTAT_Report_Items WHERE IDReport IN (SELECT ID FROM INTRASTAT_Report WHERE Rok=2025); DELETE FROM INTRASTAT_Report WHERE Rok=2025")
         End Try
     End Sub
 End Class

@@ -32,6 +32,12 @@ CREATE OPERATOR dbo.- (LEFTARG = timestamp, RIGHTARG = numeric, FUNCTION = dbo.i
 -- isnull keeps coalesce's types, and lets bit meet 0/1
 CREATE FUNCTION dbo.isnull(anycompatible, anycompatible) RETURNS anycompatible LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, $2)';
 CREATE FUNCTION dbo.isnull(boolean, integer) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, $2 <> 0)';
+-- isnull(text, number) gives text, as SQL Server converts the replacement to the first argument's type;
+-- the text pairs keep a quoted replacement ('---') text
+CREATE FUNCTION dbo.isnull(citext, integer) RETURNS citext LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, $2::text::citext)';
+CREATE FUNCTION dbo.isnull(text, integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, $2::text)';
+CREATE FUNCTION dbo.isnull(citext, citext) RETURNS citext LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, $2)';
+CREATE FUNCTION dbo.isnull(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, $2)';
 
 -- dates
 -- datetime keeps 1/300 seconds: getdate() stays on that grid, so what it stored compares equal when read back
