@@ -75,7 +75,20 @@ ALTER TABLE DOKLADY ADD
     Cislo_Interni nvarchar(50) NULL,
     Poznamka nvarchar(500) NULL,
     UCT_Mesic int NULL,
-    UCT_Rok int NULL
+    UCT_Rok int NULL,
+    ID_Stredisko int NULL,
+    Datum_ZdanPlneni datetime NULL,
+    ID_Mena int NULL,
+    ID_Mena_Cizi int NULL,
+    Castka_Celkem decimal(18,2) NULL
+GO
+
+-- The partner-name view gains the partner's company ID (ICO) that the inventory records copy.
+DROP VIEW V_KONTAKTY_NAZEV
+GO
+CREATE VIEW V_KONTAKTY_NAZEV AS
+SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev, SYSTEM_KONTAKTY.JeDodavatel_Zkratka AS Dodavatel_Zkratka, SYSTEM_KONTAKTY.ICO
+FROM SYSTEM_KONTAKTY
 GO
 ALTER TABLE DOKLADY_Prijemky ADD
     Cislo nvarchar(50) NULL
@@ -194,4 +207,44 @@ GO
 CREATE TABLE INTRASTAT_CIS_Transport (Kod nvarchar(10) PRIMARY KEY, Nazev nvarchar(255) NULL)
 GO
 CREATE TABLE INTRASTAT_CIS_StatSymbol (Kod nvarchar(20) PRIMARY KEY, Nazev nvarchar(255) NULL)
+GO
+
+-- Inventory records of an account (UCTO_INVENTARIZACE, AddInventarizace): the record and the
+-- documents whose entries leave a balance on the account.
+CREATE TABLE UCTO_Inventarizace (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Datum datetime NULL,
+    Datum_Inventarizace datetime NULL,
+    Datum_Zahajeni datetime NULL,
+    Datum_Ukonceni datetime NULL,
+    Osoba_Provedl nvarchar(100) NULL,
+    Osoba_Odpovedna nvarchar(100) NULL,
+    Misto nvarchar(100) NULL,
+    Ucet nvarchar(6) NULL
+)
+GO
+CREATE TABLE UCTO_Inventarizace_Polozky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Inventarizace int NULL,
+    ID_Doklad int NULL,
+    ID_Stredisko int NULL,
+    CastkaPocatek decimal(18,2) NULL,
+    CastkaMD decimal(18,2) NULL,
+    CastkaDL decimal(18,2) NULL,
+    Castka decimal(18,2) NULL,
+    CisloDokladu nvarchar(50) NULL,
+    CisloInterni nvarchar(50) NULL,
+    TypDokladu nvarchar(100) NULL,
+    DruhDokladu nvarchar(100) NULL,
+    PartnerNazev nvarchar(255) NULL,
+    PartnerIC nvarchar(20) NULL,
+    DatumDoklad datetime NULL,
+    DatumDokladUZP datetime NULL,
+    DokladIDMena int NULL,
+    DokladIDMenaCizi int NULL,
+    DokladCastka decimal(18,2) NULL,
+    DokladCastkaPrecenena decimal(18,2) NULL,
+    StrediskoCislo nvarchar(20) NULL,
+    StrediskoNazev nvarchar(100) NULL
+)
 GO

@@ -253,4 +253,42 @@ Public Class UctoTests
             Value("DELETE FROM INTRASTAT_Report_Items WHERE IDReport IN (SELECT ID FROM INTRASTAT_Report WHERE Rok=2025); DELETE FROM INTRASTAT_Report WHERE Rok=2025")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub UCTO_INVENTARIZACE_ListsTheDocumentsLeavingABalanceOnTheAccount()
+        Value("UPDATE UCTO_Predkontace SET Inventarizovat=1 WHERE Cislo='311901'")
+        Dim Report As Integer
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("INSERT INTO PRINT_Report (ID_Skupina, Nazev, Report) VALUES (64, N'Inventarizace', @R); SELECT SCOPE_IDENTITY()", cn)
+            cm.Parameters.AddWithValue("@R", Text.Encoding.UTF8.GetBytes("<Report Title=""Inventarizace""><Table Name=""UCTO_Inventarizace_Polozky"" /></Report>"))
+            Report = CInt(cm.ExecuteScalar())
+        End Using
+        Dim Zaplacena = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum) VALUES ('FV-INV-1', getdate()); SELECT SCOPE_IDENTITY()"))
+        Dim Otevrena = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum) VALUES ('FV-INV-2', getdate()); SELECT SCOPE_IDENTITY()"))
+        Try
+            ' The first invoice is paid in full (its balance is 0), the second one in part.
+            Value("INSERT INTO UCTO_Denik (ID_Doklad, Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka) VALUES " &
+                  "(" & Zaplacena & ", getdate(), '311901', '604901', 1000, 1000), (" & Zaplacena & ", getdate(), '221000', '311901', 1000, 1000), " &
+                  "(" & Otevrena & ", getdate(), '311901', '604901', 700, 700), (" & Otevrena & ", getdate(), '221000', '311901', 200, 200)")
+            Using F = Open(New AddInventarizace(Now.Year, "000000"))
+                Dim Ucet = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboUcet")
+                Ucet.Value = "311901"
+                ' This machine has no printer installed; the preview names one.
+                Dim Tiskarna = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboTiskarna")
+                Tiskarna.Items.Add("Tiskárna", "Tiskárna")
+                Tiskarna.SelectedIndex = 0
+                ' The print button is a label; the user's click raises its Click.
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(F, "btnPrint"), {EventArgs.Empty})
+                Application.DoEvents()
+                Assert.Equal("FV-INV-2|700.00|200.00|500.00", Value("SELECT CisloDokladu + '|' + convert(varchar(20), CastkaMD) + '|' + convert(varchar(20), CastkaDL) + '|' + convert(varchar(20), Castka) FROM UCTO_Inventarizace_Polozky"))
+                Assert.Equal(1, CInt(Value("SELECT count(*) FROM UCTO_Inventarizace_Polozky")))
+                Assert.Equal("311901", Value("SELECT Ucet FROM UCTO_Inventarizace"))
+            End Using
+            For Each Nahled In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
+                Nahled.Close()
+            Next
+        Finally
+            Value("DELETE FROM UCTO_Denik WHERE ID_Doklad IN (" & Zaplacena & ", " & Otevrena & "); DELETE FROM DOKLADY WHERE ID IN (" & Zaplacena & ", " & Otevrena & "); DELETE FROM PRINT_Report WHERE ID=" & Report)
+        End Try
+    End Sub
 End Class
