@@ -83,11 +83,12 @@ ALTER TABLE DOKLADY ADD
     Castka_Celkem decimal(18,2) NULL
 GO
 
--- The partner-name view gains the partner's company ID (ICO) that the inventory records copy.
+-- The partner-name view gains the partner's company and VAT IDs (ICO, DIC) that the inventory records
+-- and the VAT journal show.
 DROP VIEW V_KONTAKTY_NAZEV
 GO
 CREATE VIEW V_KONTAKTY_NAZEV AS
-SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev, SYSTEM_KONTAKTY.JeDodavatel_Zkratka AS Dodavatel_Zkratka, SYSTEM_KONTAKTY.ICO
+SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev, SYSTEM_KONTAKTY.JeDodavatel_Zkratka AS Dodavatel_Zkratka, SYSTEM_KONTAKTY.ICO, SYSTEM_KONTAKTY.DIC
 FROM SYSTEM_KONTAKTY
 GO
 ALTER TABLE DOKLADY_Prijemky ADD
@@ -97,10 +98,12 @@ ALTER TABLE DOKLADY_CIS_Druhy ADD
     Nazev nvarchar(100) NULL
 GO
 
--- Chart of accounts: what the balance sheet reads of an account.
+-- Chart of accounts: the statement lines an account's balance goes to, and whether it is an
+-- adjustment (opravkovy) account.
 ALTER TABLE UCTO_Predkontace ADD
     JeOpravkovy int NULL,
-    ID_Radek_Rozvaha int NULL
+    IDRadek_Rozvaha int NULL,
+    IDRadek_Vysledovka int NULL
 GO
 
 -- VAT rates (clenenI DPH): name and percentage.
@@ -113,12 +116,30 @@ GO
 ALTER TABLE UCTO_DPH ADD
     Uzamceno int NULL,
     Kurz float NULL,
-    ID_Mena int NULL
+    ID_Mena int NULL,
+    ID_Radek int NULL
 GO
 ALTER TABLE UCTO_DPH_Archiv ADD
     Uzamceno int NULL,
     Kurz float NULL,
-    ID_Mena int NULL
+    ID_Mena int NULL,
+    ID_Radek int NULL
+GO
+-- Kinds of VAT entry and the VAT statements (tax return, summary report, tax documents).
+CREATE TABLE UCTO_DPH_CIS_TypyPolozek (
+    ID int PRIMARY KEY,
+    Nazev nvarchar(100) NULL
+)
+GO
+INSERT INTO UCTO_DPH_CIS_TypyPolozek (ID, Nazev) VALUES (1, N'Doklad')
+GO
+CREATE TABLE UCTO_DPH_CIS_Sestavy (
+    ID int PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    Popis nvarchar(255) NULL
+)
+GO
+INSERT INTO UCTO_DPH_CIS_Sestavy (ID, Nazev, Popis) VALUES (1, N'Daňové přiznání', N'Přiznání k DPH'), (2, N'Souhrnné hlášení', N'Souhrnné hlášení'), (3, N'Daňové doklady', N'Seznam daňových dokladů'), (4, N'Souhrnné hlášení - doklady', N'Doklady souhrnného hlášení')
 GO
 
 -- Stock receipts and issues by period (PRIRUSTKY_SKLAD, UBYTKY_SKLAD): kinds of receipt and issue,
@@ -246,5 +267,74 @@ CREATE TABLE UCTO_Inventarizace_Polozky (
     DokladCastkaPrecenena decimal(18,2) NULL,
     StrediskoCislo nvarchar(20) NULL,
     StrediskoNazev nvarchar(100) NULL
+)
+GO
+
+-- Financial statements (UCTO_VYKAZY, FrmVykazy): the profit and loss statement (vysledovka) and the
+-- balance sheet (rozvaha) as compiled, for a year (ID_Typ 1), a month (2) or a date range (3), their
+-- amounts by line, and the lines' definitions (UCTO_SBL_*: section numbers, name, sum formula).
+CREATE TABLE UCTO_VYKAZ_Vysledovka (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(255) NULL,
+    ID_Uzivatel int NULL,
+    Datum_Sestaveni datetime NULL,
+    Obdobi_Rok int NULL,
+    Obdobi_Mesic int NULL,
+    ID_Typ int NULL,
+    Datum_Vysledovka datetime NULL,
+    Datum_Od datetime NULL,
+    Datum_Do datetime NULL
+)
+GO
+CREATE TABLE UCTO_VYKAZ_Vysledovka_Polozky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Vysledovka int NULL,
+    ID_Radek int NULL,
+    Castka decimal(18,2) NULL,
+    Castka_Minula decimal(18,2) NULL
+)
+GO
+CREATE TABLE UCTO_VYKAZ_Rozvaha (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(255) NULL,
+    ID_Uzivatel int NULL,
+    Datum_Sestaveni datetime NULL,
+    Obdobi_Rok int NULL,
+    Obdobi_Mesic int NULL,
+    ID_Typ int NULL,
+    Datum_Rozvaha datetime NULL,
+    Datum_Od datetime NULL,
+    Datum_Do datetime NULL
+)
+GO
+CREATE TABLE UCTO_VYKAZ_Rozvaha_Polozky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Rozvaha int NULL,
+    ID_Radek int NULL,
+    Castka decimal(18,2) NULL,
+    Castka_Korekce decimal(18,2) NULL,
+    Castka_Minula decimal(18,2) NULL
+)
+GO
+CREATE TABLE UCTO_SBL_Vysledovka (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    JeSoucet int NULL,
+    S_1 nvarchar(10) NULL,
+    S_2 nvarchar(10) NULL,
+    S_3 nvarchar(10) NULL,
+    Nazev nvarchar(255) NULL,
+    Radek int NULL,
+    Vzorec nvarchar(500) NULL
+)
+GO
+CREATE TABLE UCTO_SBL_Rozvaha (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    JeSoucet int NULL,
+    S_1 nvarchar(10) NULL,
+    S_2 nvarchar(10) NULL,
+    S_3 nvarchar(10) NULL,
+    Nazev nvarchar(255) NULL,
+    Radek int NULL,
+    Vzorec nvarchar(500) NULL
 )
 GO

@@ -291,4 +291,22 @@ Public Class UctoTests
             Value("DELETE FROM UCTO_Denik WHERE ID_Doklad IN (" & Zaplacena & ", " & Otevrena & "); DELETE FROM DOKLADY WHERE ID IN (" & Zaplacena & ", " & Otevrena & "); DELETE FROM PRINT_Report WHERE ID=" & Report)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DPH_PREHLED_PLNENI_ListsThisMonthsVatEntriesWithThePartner()
+        Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC) VALUES (N'Plátce DPH test', 'CZ12345678'); SELECT SCOPE_IDENTITY()"))
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, ID_Kontakt) VALUES ('FV-DPH-1', getdate(), @ID); SELECT SCOPE_IDENTITY()", Partner))
+        Try
+            Value("INSERT INTO UCTO_DPH (ID_Doklad, Datum, Zaklad, Dan, ID_Typ) VALUES (@ID, getdate(), 1000, 210, 1), (@ID, dateadd(month, -13, getdate()), 50, 10, 1)", Doklad)
+            Using F = Open(New FrmPrehledPlneniDPH)
+                Dim R = Rows(Find(Of UltraGrid)(F, "GrdItems")).Single(Function(x) x.Cells("Cislo_Dokladu").Value & "" = "FV-DPH-1")
+                Assert.Equal("Plátce DPH test", R.Cells("Nazev_Firmy").Value & "")
+                Assert.Equal("CZ12345678", R.Cells("DIC").Value & "")
+                Assert.Equal(210D, CDec(R.Cells("Dan").Value))
+            End Using
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+        End Try
+    End Sub
 End Class
