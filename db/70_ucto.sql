@@ -76,11 +76,7 @@ ALTER TABLE DOKLADY ADD
     Poznamka nvarchar(500) NULL,
     UCT_Mesic int NULL,
     UCT_Rok int NULL,
-    ID_Stredisko int NULL,
-    Datum_ZdanPlneni datetime NULL,
-    ID_Mena int NULL,
-    ID_Mena_Cizi int NULL,
-    Castka_Celkem decimal(18,2) NULL
+    Castka_Celkem float NULL
 GO
 
 -- The partner-name view gains the partner's company and VAT IDs (ICO, DIC) that the inventory records
@@ -142,40 +138,21 @@ GO
 INSERT INTO UCTO_DPH_CIS_Sestavy (ID, Nazev, Popis) VALUES (1, N'Daňové přiznání', N'Přiznání k DPH'), (2, N'Souhrnné hlášení', N'Souhrnné hlášení'), (3, N'Daňové doklady', N'Seznam daňových dokladů'), (4, N'Souhrnné hlášení - doklady', N'Doklady souhrnného hlášení')
 GO
 
--- Stock receipts and issues by period (PRIRUSTKY_SKLAD, UBYTKY_SKLAD): kinds of receipt and issue,
--- the receipt's warehouse, centre, user and free supplier text, and each line's posting.
-CREATE TABLE DOKLADY_CIS_Druh_Prijmu (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    Nazev nvarchar(100) NULL
-)
-GO
-CREATE TABLE DOKLADY_CIS_Druh_Vydeje (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    Nazev nvarchar(100) NULL
-)
-GO
+-- Stock receipts and issues by period (PRIRUSTKY_SKLAD, UBYTKY_SKLAD): the receipt's centre and free
+-- supplier text, and each line's posting (kinds of receipt and issue, warehouse, user: 68_prevod.sql).
 ALTER TABLE DOKLADY_Prijemky ADD
-    ID_Sklad int NULL,
     ID_Stredisko int NULL,
-    ID_Uzivatel int NULL,
-    Dodavatel_Text nvarchar(255) NULL,
-    ID_DruhPrijmu int NULL,
-    ID_DruhVydeje int NULL
+    Dodavatel_Text nvarchar(255) NULL
 GO
 ALTER TABLE DOKLADY_Polozky ADD
-    Cena_MJ_Nakupni float NULL,
     UCT_Ucet_PV_MD nvarchar(20) NULL,
     UCT_Ucet_PV_DL nvarchar(20) NULL,
     UCT_PV_IDDenik nvarchar(50) NULL
 GO
--- Partners by name and products by group, as the stock lists join them.
+-- Partners by name, as the stock lists join them (products by group: std_Produkty, 68_prevod.sql).
 CREATE VIEW std_Kontakty AS
 SELECT SYSTEM_Kontakty.ID, SYSTEM_Kontakty.NazevFirmy AS Nazev_Firmy
 FROM SYSTEM_Kontakty
-GO
-CREATE VIEW std_Produkty AS
-SELECT SKLAD_Produkty.ID, SKLAD_Produkty.Kod_Zbozi, SKLAD_CIS_Nazvy.Nazev AS Nazev_Polozky
-FROM SKLAD_Produkty LEFT JOIN SKLAD_CIS_Nazvy ON SKLAD_CIS_Nazvy.ID = SKLAD_Produkty.ID_Nazev
 GO
 
 -- Intrastat reports (FLIntrastat): a month's report for imports (IDTyp 1) or exports (2), who

@@ -57,12 +57,12 @@ Public Class UctoTests
     End Function
 
     ''' <summary>Runs Action, which opens the journal entry dialog modally; Fill gets the open dialog.</summary>
-    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.FrmUpravaZaznamu))
+    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.EditorZaznamu))
         Dim Done As Boolean = False
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
                                       If Done Then Return
-                                      Dim Dlg = Application.OpenForms.OfType(Of Core.FrmUpravaZaznamu).LastOrDefault()
+                                      Dim Dlg = Application.OpenForms.OfType(Of Core.EditorZaznamu).LastOrDefault()
                                       If Dlg Is Nothing OrElse Not Dlg.Visible Then Return
                                       Done = True
                                       Fill(Dlg)
@@ -75,15 +75,15 @@ Public Class UctoTests
     End Sub
 
     ''' <summary>Fills the entry dialog (date, MD and DAL account by number, amount, text) and confirms it.</summary>
-    Private Shared Function Zapis(Datum As Date, MD As String, DL As String, Castka As Decimal, Text As String) As Action(Of Core.FrmUpravaZaznamu)
+    Private Shared Function Zapis(Datum As Date, MD As String, DL As String, Castka As Decimal, Text As String) As Action(Of Core.EditorZaznamu)
         Return Sub(Dlg)
-                   Find(Of DateTimePicker)(Dlg, "DteDatum").Value = Datum
+                   Find(Of DateTimePicker)(Dlg, "Datum").Value = Datum
                    For Each Pole In {"MD", "DL"}
-                       Dim Cbo = Find(Of ComboBox)(Dlg, "Cbo" & Pole)
+                       Dim Cbo = Find(Of ComboBox)(Dlg, Pole)
                        Cbo.SelectedItem = Cbo.Items.Cast(Of KeyValuePair(Of Integer, String)).First(Function(p) p.Value.StartsWith(If(Pole = "MD", MD, DL)))
                    Next
-                   Find(Of NumericUpDown)(Dlg, "NumCastka").Value = Castka
-                   Find(Of TextBox)(Dlg, "TxtText").Text = Text
+                   Find(Of TextBox)(Dlg, "Castka").Text = Castka.ToString()
+                   Find(Of TextBox)(Dlg, "Text").Text = Text
                    Find(Of Button)(Dlg, "BtnOK").PerformClick()
                End Sub
     End Function

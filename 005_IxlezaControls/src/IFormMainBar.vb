@@ -849,7 +849,7 @@ Public Class IFormMainBar
     ''' SortedList orders by key, so the OR chain follows key order, not the order of the Add calls.
     ''' </summary>
     Private SearchColumnsText As New SortedList(Of String, SearchColumn)
-    Private SearchColumnsDate As SortedList(Of String, SearchColumn)
+    Private SearchColumnsDate As New SortedList(Of String, SearchColumn)
     Private Class SearchColumn
         Public Property Key As String = ""
         Public Property Text As String = ""
@@ -882,8 +882,32 @@ Public Class IFormMainBar
         ThisWeek = LastWeek
         StartMonth = CurrentMonth
         CurrentYear = ThisYear
+        Month = LastMonth
+        ' Names the parts' designers store: no preset range (0), or the ranges above.
         None = 0
-        Month = CurrentMonth
+        srNone = 0
+        NoDateFilter = 0
+        DontChange = 0
+        DefaultValue = 0
+        Manualni = 0
+        OpenEnd = 0
+        ThisDay = 1
+        Day = 1
+        IncludingToday = 1
+        Week = 2
+        OneWeek = 2
+        SevenDays = 2
+        NextMonth = 3
+        MonthBeginning = 20
+        CurrenMonth = 20
+        Ytd = 21
+        markYear = 21
+        Monthly = CurrentMonth
+        ThisMonthStart = CurrentMonth
+        ' Denni prehledy (kontrola fiskalniho modulu) zacinaji dnesnim dnem.
+        [Next] = LastDay
+        ' Vsechny zaznamy: editory data se nenastavuji.
+        VsechnyZaznamy = 0
         CurrentMonthStart = CurrentMonth
         MesicVcera = LastMonth
         Prev_Quarter = LastCompleteQuarter

@@ -26,18 +26,40 @@ Public Enum SearchOptions
     ''' Full-text search: the stored value contains the entered value (the same as Contains)
     ''' </summary>
     Fulltext = Contains
+    FulltextSearch = Contains
     ''' <summary>
     ''' Names that designers of other versions of the bar write; they search as the bar's default,
     ''' StartWith.
     ''' </summary>
     StartsFrom = StartWith
+    None = StartWith
     InHeader = StartWith
     DateRange = StartWith
     OptionsToolsFilter = StartWith
+    ACTUAL = StartWith
+    ' Names the parts' designers store for their default search mode (StartWith, the first).
+    [Default] = StartWith
+    [Nothing] = StartWith
+    Empty = StartWith
+    Normal = StartWith
+    Classic = StartWith
+    Simple = StartWith
+    Search = StartWith
+    SearchAll = StartWith
+    SearchAtBegin = StartWith
+    SearchName = StartWith
+    Code = StartWith
+    CisloDokladu = StartWith
+    Bez_ohraniceni = StartWith
+    [Or] = StartWith
+    NumericStringRegExp = StartWith
+    EntryByWord = Contains
+    Contained = Contains
+    scoClearBeforeSearch = StartWith
+    [Equals] = Exact
+    All = Contains
     Standard = StartWith
     StartText = StartWith
     NotSet = StartWith
-    None = StartWith
     NoOption = StartWith
-    All = StartWith
 End Enum

@@ -25,21 +25,61 @@ Public Class Translator
     ''' Vyraz T-SQL s nazvem posledni akce ukolu (NETCore.Project.Enums.TasktStates) podle hodnoty
     ''' vyrazu Column, pojmenovany Alias.
     ''' </summary>
-    Public Shared Function TSQLYesNo(ByVal Column As String, ByVal [Alias] As String) As String
-        Return "CASE WHEN isnull(" & Column & ",0)<>0 THEN N'Ano' ELSE N'Ne' END as " & [Alias]
-    End Function
-
-    ''' <summary>
-    ''' Vyraz T-SQL s textem Ano/Ne podle priznaku Column, pojmenovany Alias (viz TSQLYesNo).
-    ''' </summary>
     Public Shared Function TSQLProjectItemStates(ByVal Column As String, ByVal [Alias] As String) As String
         Return "CASE " & Column & " WHEN 1 THEN N'Nový' WHEN 2 THEN N'Požadavek' WHEN 3 THEN N'Platba potvrzena' " &
                "WHEN 4 THEN N'Přislíbena podpora' WHEN 5 THEN N'Čeká na podporu' WHEN 6 THEN N'Schváleno' WHEN 7 THEN N'Změněno' ELSE N'' END as " & [Alias]
     End Function
 
+    ''' <summary>
+    ''' Vyraz T-SQL s nazvem stavu vyrobniho prikazu (NETCore.Vyroba.Enums.ProduceStates) podle
+    ''' hodnoty sloupce Column, pojmenovany Alias.
+    ''' </summary>
+    Public Shared Function TSQLProduceStates(ByVal Column As String, ByVal [Alias] As String) As String
+        Return "CASE isnull(" & Column & "," & CInt(NETCore.Vyroba.Enums.ProduceStates.Zahajeno) & ") WHEN " & CInt(NETCore.Vyroba.Enums.ProduceStates.Zahajeno) & " THEN N'Zahájeno' " &
+               "WHEN " & CInt(NETCore.Vyroba.Enums.ProduceStates.Vyrobeno) & " THEN N'Vyrobeno' ELSE N'' END as " & [Alias]
+    End Function
+
+    ''' <summary>
+    ''' Vyraz T-SQL s nazvem stavu zapisu dokladu ve fiskalnim modulu (kontrola FM: 0 a 1 zapsano,
+    ''' 2 zapsano jiny den, 3 vystaveno jiny den, 4 nezapsano), pojmenovany Alias.
+    ''' </summary>
+    Public Shared Function TSQLFMRecordControlStates(ByVal Column As String, ByVal [Alias] As String) As String
+        Return "CASE " & Column & " WHEN 0 THEN N'Zapsáno' WHEN 1 THEN N'Zapsáno' WHEN 2 THEN N'Zapsáno jiný den' " &
+               "WHEN 3 THEN N'Vystaveno jiný den' WHEN 4 THEN N'Nezapsáno' ELSE N'' END as " & [Alias]
+    End Function
+
     ''' <summary>Vyraz T-SQL s prekladem textoveho sloupce do jazyka aplikace; texty se drzi v jednom jazyce, takze je to sloupec sam.</summary>
     Public Shared Function TSQLDynamic(ByVal Column As String) As String
         Return Column
+    End Function
+
+    ''' <summary>
+    ''' Text c. ID z tabulky prekladu (GLOBAL_LocalizedStrings) v jazyce aplikace; bez radku
+    ''' ceske zneni, bez obou prazdny text.
+    ''' </summary>
+    Public Shared Function LocalizedString(ByVal ID As Integer) As String
+        Dim cm As New SqlCommand("SELECT TOP 1 Text FROM GLOBAL_LocalizedStrings WHERE ID=@ID ORDER BY CASE WHEN Lang=@Lang THEN 0 ELSE 1 END", NETCore.Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@Lang", Ixleza.Controls.TSaver.ActiveLanguage.ToString)
+            Return Trim(cm.ExecuteScalar & "")
+        Finally
+            NETCore.Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>SQL vyraz: Ano/Ne podle hodnoty Vyraz (1 = Ano), pojmenovany Alias.</summary>
+    Public Shared Function TSQLYesNo(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return "CASE WHEN " & Vyraz & "=1 THEN N'" & Ixleza.Controls.TSaver.TranslateObject("Ano") & "' ELSE N'" & Ixleza.Controls.TSaver.TranslateObject("Ne") & "' END AS [" & [Alias] & "]"
+    End Function
+
+    ''' <summary>SQL vyraz: nazev formy uhrady (1 hotove, 2 prevodem) hodnoty Vyraz, pojmenovany Alias.</summary>
+    Public Shared Function TSQLPayments(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return "CASE " & Vyraz & " WHEN 1 THEN N'" & Ixleza.Controls.TSaver.TranslateObject("Hotově") & "' WHEN 2 THEN N'" & Ixleza.Controls.TSaver.TranslateObject("Převodem") & "' ELSE N'' END AS [" & [Alias] & "]"
+    End Function
+
+    Public Shared Function TSQLPaymentType(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return TSQLPayments(Vyraz, [Alias])
     End Function
 
 End Class

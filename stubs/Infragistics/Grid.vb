@@ -57,6 +57,7 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Enum HeaderClickAction
         [Default] = 0 : [Select] : SortSingle : SortMulti : ExternalSortSingle : ExternalSortMulti
         SortMultiSelectExtended
+        SelectExclusive
     End Enum
     Public Enum RowSizing
         [Default] = 0 : Fixed : Free : AutoFixed : AutoFree : Sychronized
@@ -89,6 +90,7 @@ Namespace Infragistics.Win.UltraWinGrid
         [Default] = 0 : Edit : EditButton : CheckBox : DropDown : DropDownList : DropDownValidate : Button : DropDownCalendar : [Date] : DateTime : Time : [Integer] : [Double] : Currency : URL : Image
         CurrencyNonNegative
         TextBox
+        NoEdit
     End Enum
     Public Enum SortIndicator
         [Default] = 0 : None : Ascending : Descending : Disabled
@@ -101,6 +103,8 @@ Namespace Infragistics.Win.UltraWinGrid
         ExpandAll
         ToggleCellSel
         ToggleEditMode
+        NextRowByTabSequence
+        PrevRowByTabSequence
     End Enum
     Public Enum SummaryType
         Average = 0 : Count : Formula : Maximum : Minimum : Sum : Custom
@@ -114,7 +118,10 @@ Namespace Infragistics.Win.UltraWinGrid
 #Region "Layout"
     ''' <summary>Settings for all bands, kept and applied to the DataGridView where it has a like member.</summary>
     Public Class UltraGridOverride
-        Public Property GroupByRowDescriptionMask As String
+        Public Property FixedRowStyle As FixedRowStyle
+        Public Property FixedRowSortOrder As FixedRowSortOrder
+        Public Property FixedRowIndicator As FixedRowIndicator
+        Public Property FixedRowAppearance As New Appearance
         Public Property AllowAddNew As AllowAddNew
         Public Property AllowColMoving As AllowColMoving
         Public Property AllowColSwapping As AllowColSwapping
@@ -134,6 +141,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property FixedHeaderIndicator As FixedHeaderIndicator
         Public Property GroupByColumnsHidden As Object
         Public Property GroupByRowAppearance As New Appearance
+        Public Property SelectTypeGroupByRow As SelectType
         Public Property GroupByRowInitialExpansionState As GroupByRowInitialExpansionState
         Public Property GroupBySummaryDisplayStyle As GroupBySummaryDisplayStyle
         Public Property GroupBySummaryValueAppearance As New Appearance
@@ -272,6 +280,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property BandLabelAppearance As New Appearance
         Public Property PromptAppearance As New Appearance
         Public Property BorderStyle As UIElementBorderStyle
+        Public Property ButtonBorderStyle As UIElementBorderStyle
+        Public Property Style As GroupByBoxStyle
     End Class
 
     ''' <summary>Layout of the grid: its bands and the settings for all of them.</summary>
@@ -284,6 +294,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property SplitterBarVerticalAppearance As New Appearance
         Public Property UseFixedHeaders As Boolean
         Public ReadOnly Grid As UltraGrid
+        ''' <summary>Column scroll regions of the designer; the grid scrolls as one region.</summary>
+        Public ReadOnly Property ColScrollRegions As New List(Of ColScrollRegion)
         Friend Sub New(grid As UltraGrid)
             Me.Grid = grid
             Bands = New BandsCollection(Me)
@@ -341,10 +353,13 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property ViewStyleBand As ViewStyleBand
         Public Property CaptionVisible As DefaultableBoolean
         Public Property CaptionAppearance As New Appearance
-        Public Property EmptyRowSettings As Object
+        Public Property EmptyRowSettings As New EmptyRowSettings
         Public Property LoadStyle As Integer
         Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType)
             Grid.AutoResizeColumns(If(includeHeader, DataGridViewAutoSizeColumnsMode.AllCells, DataGridViewAutoSizeColumnsMode.DisplayedCellsExceptHeader))
+        End Sub
+        Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType, includeSummaries As Boolean)
+            PerformAutoResizeColumns(includeHeader, type)
         End Sub
         Public Sub Reset()
         End Sub
@@ -414,13 +429,14 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.Key = key : ParentIndex = parentIndex
             Columns = New ColumnsCollection(Me)
             SortedColumns = New SortedColumnsCollection(Me)
+            Groups = New UltraGridGroupsCollection(Me)
         End Sub
         Public Property Key As String
         Public Property Index As Integer
         Public ReadOnly Property ParentIndex As Integer
         Public Layout As UltraGridLayout
         Friend Bound As Boolean
-        Public ReadOnly Property Groups As New GroupsCollection
+        Public Property GroupHeaderLines As Integer = 1
         ''' <summary>Fits the shown columns to their content.</summary>
         Public Sub PerformAutoResizeColumns(sizeHiddenColumns As Boolean, type As PerformAutoSizeType)
             If Layout IsNot Nothing AndAlso Index = 0 Then Layout.Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
@@ -435,6 +451,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property CardView As Boolean
         Public Property Header As New BandHeader
         Public ReadOnly Property SortedColumns As SortedColumnsCollection
+        Public ReadOnly Property Groups As UltraGridGroupsCollection
         Public ReadOnly Property Summaries As New SummarySettingsCollection
         Public ReadOnly Property Layout2 As UltraGridLayout
             Get
@@ -456,6 +473,13 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub New(band As UltraGridBand)
             _band = band
         End Sub
+        ''' <summary>Sorts the bound rows again by the sort columns.</summary>
+        Public Sub RefreshSort(ByVal RegroupRows As Boolean)
+            ApplySort()
+        End Sub
+        Public Overloads Function Add(key As String, descending As Boolean) As UltraGridColumn
+            Return Add(key, descending, False)
+        End Function
         Public Overloads Function Add(key As String, descending As Boolean, groupBy As Boolean) As UltraGridColumn
             If Not _band.Columns.Exists(key) Then _band.Columns.Add(New UltraGridColumn(key))
             Dim col = _band.Columns(key)
@@ -519,6 +543,9 @@ Namespace Infragistics.Win.UltraWinGrid
 
     Public Class ColumnHeader
         Public Property Tag As Object
+        Public Property Selected As Boolean
+        Public Property CheckBoxVisibility As HeaderCheckBoxVisibility
+        Public Property CheckBoxSynchronization As HeaderCheckBoxSynchronization
         Friend Column_ As UltraGridColumn
         Private _caption As String
         Public Property Caption As String
@@ -573,6 +600,9 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property PreferredCellSize As Size
         Public Property PreferredLabelSize As Size
         Public Property LabelPosition As Integer
+        Public Property MinimumCellSize As Size
+        Public Property MinimumLabelSize As Size
+        Public Property AllowLabelSizing As RowLayoutSizing
     End Class
 
     ''' <summary>A column of a band; its settings go onto the DataGridView column that shows it.</summary>
@@ -598,7 +628,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property DisplayFormat As String = "{0}"
     End Class
     Public Class UltraGridColumn
-        Public Property Group As UltraGridGroup
         Public Property AllowRowSummaries As AllowRowSummaries
         Public Property AutoCompleteMode As AutoCompleteMode
         Public Property AutoSizeEdit As DefaultableBoolean
@@ -615,10 +644,21 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub New(key As String, index As Integer, ByVal b As Boolean)
             Me.New(key)
         End Sub
+        Public Sub New(key As String, index As Integer, valueList As Object, sortIndex As Integer, sortIndicator As SortIndicator, hidden As Boolean)
+            Me.New(key)
+            Me.SortIndicator = sortIndicator
+        End Sub
         Public Property Key As String
         Public Property Index As Integer
         Public Property Band As UltraGridBand
         Public ReadOnly Property Header As ColumnHeader
+        ''' <summary>The column group (band Groups) whose header stands over the column.</summary>
+        Public Property Group As UltraGridGroup
+        Public ReadOnly Property Layout As UltraGridLayout
+            Get
+                Return If(Band Is Nothing, Nothing, Band.Layout)
+            End Get
+        End Property
         Public ReadOnly Property RowLayoutColumnInfo As New RowLayoutColumnInfo
         Friend Shown As DataGridViewColumn
         Friend Unbound As Boolean
@@ -742,6 +782,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub New(row As UltraGridRow, column As UltraGridColumn)
             Row_ = row : Column_ = column
         End Sub
+        Public Property ButtonAppearance As New Appearance
         Private ReadOnly Property Shown As DataGridViewCell
             Get
                 If Column_.Shown Is Nothing OrElse Column_.Shown.DataGridView Is Nothing Then Return Nothing
@@ -895,6 +936,8 @@ Namespace Infragistics.Win.UltraWinGrid
 
     ''' <summary>A row of the grid, kept for one DataGridView row.</summary>
     Public Class UltraGridRow
+        Public Property AllowFixing As DefaultableBoolean
+        Public Property Fixed As Boolean
         ''' <summary>Whether the row hides its preview (description) area.</summary>
         Public Property AutoPreviewHidden As Boolean = True
         Friend ReadOnly Grid As UltraGrid
@@ -941,6 +984,17 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Not Shown.IsNewRow
             End Get
         End Property
+        ''' <summary>Rows here belong to one band with no parent rows.</summary>
+        Public ReadOnly Property HasParent As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+        Public Sub ExpandAncestors()
+        End Sub
+        ''' <summary>The bound view keeps its sort, so the row already stands at its sorted place.</summary>
+        Public Sub RefreshSortPosition()
+        End Sub
         Public ReadOnly Property IsGroupByRow As Boolean
             Get
                 Return False
@@ -1035,15 +1089,6 @@ Namespace Infragistics.Win.UltraWinGrid
                 Shown.Height = value
             End Set
         End Property
-        ''' <summary>Appearance of the row's cells: the row's Appearance.</summary>
-        Public Property CellAppearance As Appearance
-            Get
-                Return Appearance
-            End Get
-            Set(value As Appearance)
-                Appearance = value
-            End Set
-        End Property
         Private _app As Appearance
         Public Property Appearance As Appearance
             Get
@@ -1087,6 +1132,25 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub Refresh()
             Grid.InvalidateRow(Shown.Index)
         End Sub
+        ''' <summary>The appearance of all the row's cells (the row's own appearance).</summary>
+        Public Property CellAppearance As Appearance
+            Get
+                Return Appearance
+            End Get
+            Set(value As Appearance)
+                Appearance = value
+            End Set
+        End Property
+        ''' <summary>True once the row is no longer shown by a grid.</summary>
+        Public ReadOnly Property Disposed As Boolean
+            Get
+                If Shown.DataGridView Is Nothing OrElse Shown.Index < 0 OrElse Shown.Index >= Grid.BaseRows.Count Then Return True
+                Return Grid.BaseRows(Shown.Index) IsNot Shown
+            End Get
+        End Property
+        Public Sub PerformAutoSize()
+            If Not Disposed Then Grid.AutoResizeRow(Shown.Index)
+        End Sub
         Public Sub Refresh(action As Object)
             If TypeOf action Is RefreshRow AndAlso CType(action, RefreshRow) = RefreshRow.FireInitializeRow Then Grid.FireInitializeRow(Me)
             Refresh()
@@ -1107,6 +1171,9 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Class RowsCollection
         Implements IEnumerable(Of UltraGridRow)
         Private ReadOnly _grid As UltraGrid
+        ''' <summary>The rows belong to the grid's data source; nothing is held here to release.</summary>
+        Public Sub Dispose()
+        End Sub
         Friend Sub New(grid As UltraGrid)
             _grid = grid
         End Sub
@@ -1167,6 +1234,9 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return DataRows.Cast(Of Object).ToArray
             End Get
         End Property
+        Public Sub Refresh(action As Object, fireInitializeRow As Boolean)
+            Refresh(If(fireInitializeRow, RefreshRow.FireInitializeRow, action))
+        End Sub
         Public Sub Refresh(action As Object)
             If TypeOf action Is RefreshRow AndAlso CType(action, RefreshRow) = RefreshRow.FireInitializeRow Then
                 For Each r In DataRows.ToList
@@ -1180,7 +1250,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub CollapseAll(recursive As Boolean)
         End Sub
         Public Function GetEnumerator() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
-            Return DataRows.ToList.GetEnumerator
+            Return New RowEnumerator(DataRows.ToList)
         End Function
         Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
             Return GetEnumerator()
@@ -1324,6 +1394,12 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property Row As UltraGridRow
         Public ReadOnly Property ReInitialize As Boolean
     End Class
+    Public Class InitializeGroupByRowEventArgs : Inherits EventArgs
+        Public Sub New(row As UltraGridRow)
+            Me.Row = row
+        End Sub
+        Public ReadOnly Property Row As UltraGridRow
+    End Class
     Public Class RowEventArgs : Inherits EventArgs
         Public Sub New(row As UltraGridRow)
             Me.Row = row
@@ -1407,6 +1483,8 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Public Event InitializeLayout As EventHandler(Of InitializeLayoutEventArgs)
         Public Event InitializeRow As EventHandler(Of InitializeRowEventArgs)
+        ''' <summary>Raised for group rows; rows here are not grouped, so it is not raised.</summary>
+        Public Event InitializeGroupByRow As EventHandler(Of InitializeGroupByRowEventArgs)
         Public Event AfterRowActivate As EventHandler
         Public Event BeforeRowActivate As EventHandler(Of RowEventArgs)
         Public Event AfterCellActivate As EventHandler
@@ -1433,7 +1511,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event BeforeSelectChange As EventHandler(Of BeforeSelectChangeEventArgs)
         Public Event AfterRowRegionScroll As EventHandler(Of RowScrollRegionEventArgs)
         Public Event MouseEnterElement As EventHandler(Of UIElementEventArgs)
-        Public Event InitializeGroupByRow As EventHandler(Of InitializeGroupByRowEventArgs)
 
         Private ReadOnly _rowMap As New Dictionary(Of DataGridViewRow, UltraGridRow)
         ''' <summary>
@@ -1562,6 +1639,9 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>Matches the band's columns with the shown columns and raises the layout and row events.</summary>
         Private Sub Bind()
             If MyBase.DataSource Is Nothing Then Return
+            ' A source with no columns yet (an UltraDataSource whose designer adds them later) has
+            ' nothing to lay out.
+            If Columns.Count = 0 Then Return
             _rowMap.Clear()
             Dim band = DisplayLayout.Bands.EnsureRoot(If(MyBase.DataMember <> "", MyBase.DataMember, "Band 0"))
             band.Bound = True
@@ -1749,8 +1829,8 @@ Namespace Infragistics.Win.UltraWinGrid
                 Case UltraGridAction.EnterEditMode : Return BeginEdit(True)
                 Case UltraGridAction.ExitEditMode : Return EndEdit()
                 Case UltraGridAction.CommitRow : Return EndEdit()
-                Case UltraGridAction.AboveCell, UltraGridAction.PrevRow : Return MoveRow(-1)
-                Case UltraGridAction.BelowCell, UltraGridAction.NextRow : Return MoveRow(1)
+                Case UltraGridAction.AboveCell, UltraGridAction.PrevRow, UltraGridAction.PrevRowByTabSequence : Return MoveRow(-1)
+                Case UltraGridAction.BelowCell, UltraGridAction.NextRow, UltraGridAction.NextRowByTabSequence : Return MoveRow(1)
                 Case UltraGridAction.FirstRowInBand, UltraGridAction.FirstRowInGrid
                     Dim r = Rows.VisibleRows.FirstOrDefault
                     Return r IsNot Nothing AndAlso r.Activate

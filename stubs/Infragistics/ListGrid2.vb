@@ -18,16 +18,6 @@ Namespace Infragistics.Win.UltraWinListView
 End Namespace
 
 Namespace Infragistics.Win.UltraWinGrid
-    Public Class InitializeGroupByRowEventArgs : Inherits EventArgs
-        Public Sub New(row As UltraGridRow, reInitialize As Boolean)
-            Me.Row = row : Me.ReInitialize = reInitialize
-        End Sub
-        Public ReadOnly Property Row As UltraGridRow
-        Public ReadOnly Property ReInitialize As Boolean
-    End Class
-End Namespace
-
-Namespace Infragistics.Win.UltraWinGrid
     ''' <summary>The rows fixed at the top of a rows collection.</summary>
     Public Class FixedRowsCollection
         Inherits List(Of UltraGridRow)
@@ -37,6 +27,7 @@ End Namespace
 Namespace Infragistics.Win.UltraWinListView
     Public Enum Sorting
         None = 0 : Ascending : Descending
+        [Default] = None
     End Enum
     Public Module GroupsCollectionExtensions
         ''' <summary>True when the list has a group with this key.</summary>

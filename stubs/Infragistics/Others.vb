@@ -160,8 +160,23 @@ Namespace Infragistics.Win.UltraWinTree
     ''' <summary>A node: a TreeNode whose Name is its key.</summary>
     Public Class UltraTreeNode
         Inherits TreeNode
+        ''' <summary>Collapses the node and every node below it.</summary>
+        Public Sub CollapseAll()
+            Collapse(False)
+        End Sub
+        ''' <summary>The top node of the branch holding this node.</summary>
+        Public ReadOnly Property RootNode As UltraTreeNode
+            Get
+                Dim n As UltraTreeNode = Me
+                While n.Parent IsNot Nothing
+                    n = n.Parent
+                End While
+                Return n
+            End Get
+        End Property
         Public Sub New()
             Nodes = New TreeNodesCollection(MyBase.Nodes)
+            Cells = New UltraTreeNodeCellsCollection(Me)
         End Sub
         Public Sub New(key As String)
             Me.New()
@@ -182,7 +197,17 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows ReadOnly Property Nodes As TreeNodesCollection
         Public ReadOnly Property Override As New NodeOverride
         Public ReadOnly Property LeftImages As New List(Of Object)
-        Public ReadOnly Property Cells As New Dictionary(Of String, Object)
+        Public ReadOnly Property Cells As UltraTreeNodeCellsCollection
+        Public Sub SetCellValue(column As UltraTreeNodeColumn, value As Object)
+            Cells(column).Value = value
+        End Sub
+        Public Function GetCellValue(column As UltraTreeNodeColumn) As Object
+            Return Cells(column).Value
+        End Function
+        ''' <summary>Repaints the tree that shows the node.</summary>
+        Public Sub Update()
+            If TreeView IsNot Nothing Then TreeView.Invalidate()
+        End Sub
         Public Property DataKey As Object
         Public Property Visible As Boolean = True
         Public Property Enabled As Boolean = True
@@ -231,6 +256,9 @@ Namespace Infragistics.Win.UltraWinTree
             End Get
         End Property
         Public Sub BringIntoView()
+            EnsureVisible()
+        End Sub
+        Public Sub BringIntoView(ByVal allowScrollingToTop As Boolean)
             EnsureVisible()
         End Sub
         ''' <summary>Edits the node's text in place; the tree allows it for this edit.</summary>
@@ -337,6 +365,15 @@ Namespace Infragistics.Win.UltraWinTree
     End Class
 
     Public Class UltraTreeNodeColumn
+        Public Property AllowCellEdit As AllowCellEdit
+        Public Property AllowMoving As Object
+        Public Property AutoSizeMode As ColumnAutoSizeMode
+        Public Property ButtonDisplayStyle As ButtonDisplayStyle
+        Public Property CellAppearance As New Appearance
+        Public Property HeaderAppearance As New Appearance
+        Public Property EditorComponent As Object
+        Public Property Format As String
+        Public ReadOnly Property LayoutInfo As New UltraTreeNodeColumnLayoutInfo
         Public Property Key As String = ""
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
@@ -376,11 +413,19 @@ Namespace Infragistics.Win.UltraWinTree
     End Class
     Public Class UltraTreeColumnSet
         Public Property Key As String = ""
+        Public Property BorderStyleCell As UIElementBorderStyle
+        Public Property CellAppearance As New Appearance
+        Public Property CellWrapText As DefaultableBoolean
         Public ReadOnly Property Columns As New TreeColumnsCollection
     End Class
     Public Class UltraTreeColumnSettings
         Public Property RootColumnSet As New UltraTreeColumnSet
         Public Property AutoFitColumns As Integer
+        Public Property ActiveCellAppearance As New Appearance
+        Public Property CellAppearance As New Appearance
+        Public Property BorderStyleCell As UIElementBorderStyle
+        Public Property CellWrapText As DefaultableBoolean
+        Public Property HeaderStyle As HeaderStyle
     End Class
     Public Class UltraTreeNodeColumnHeaderUIElement
         Inherits UIElement
@@ -418,6 +463,31 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows Event AfterSelect As EventHandler(Of SelectEventArgs)
         Public Shadows Event BeforeExpand As EventHandler(Of CancelableNodeEventArgs)
         Public Shadows Event AfterLabelEdit As EventHandler(Of NodeEventArgs)
+        Public Shadows Event AfterCheck As EventHandler(Of NodeEventArgs)
+        Public Shadows Event AfterExpand As EventHandler(Of NodeEventArgs)
+        Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
+        Friend Sub OnCellValueChanged(e As CellValueChangedEventArgs)
+            RaiseEvent CellValueChanged(Me, e)
+        End Sub
+        ''' <summary>Cell events of trees with column sets.</summary>
+        Public Event AfterNodeUpdate As EventHandler(Of NodeEventArgs)
+        Public Event BeforeCellEnterEditMode As EventHandler(Of BeforeCellEnterEditModeEventArgs)
+        Public Event BeforeCellExitEditMode As EventHandler(Of BeforeCellExitEditModeEventArgs)
+        Public Event AfterCellExitEditMode As EventHandler(Of AfterCellExitEditModeEventArgs)
+        Protected Overrides Sub OnAfterCheck(e As TreeViewEventArgs)
+            MyBase.OnAfterCheck(e)
+            RaiseEvent AfterCheck(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
+        End Sub
+        Protected Overrides Sub OnAfterExpand(e As TreeViewEventArgs)
+            MyBase.OnAfterExpand(e)
+            RaiseEvent AfterExpand(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
+        End Sub
+        ''' <summary>Raised when the user starts dragging the selected node.</summary>
+        Public Event SelectionDragStart As EventHandler
+        Protected Overrides Sub OnItemDrag(e As ItemDragEventArgs)
+            MyBase.OnItemDrag(e)
+            RaiseEvent SelectionDragStart(Me, EventArgs.Empty)
+        End Sub
         ''' <summary>The selected node, or none.</summary>
         Public ReadOnly Property SelectedNodes As List(Of UltraTreeNode)
             Get
@@ -540,10 +610,20 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property SubItemAppearance As New Appearance
     End Class
     Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
+        Public Property AllowSorting As DefaultableBoolean
+        Public Property ItemAppearance As New Appearance
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
+        Public Property VisibleInTilesView As DefaultableBoolean
+        Public Property VisiblePositionInTilesView As Integer
         Public Sub New()
         End Sub
+        Public Property VisibleInDetailsView As DefaultableBoolean
+        Public Property AllowSorting As DefaultableBoolean
+        Public Property ShowSortIndicators As DefaultableBoolean
+        Public Property NullText As String
+        Public Property ValueList As Object
+        Public Property EditorComponent As Object
         Public Sub New(key As String)
             Me.Key = key
             Me.Text = key
@@ -599,7 +679,21 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub New()
             SubItems = New SubItemsCollection(Me)
         End Sub
+        Public Sub BringIntoView()
+            EnsureVisible()
+        End Sub
         Public Shadows ReadOnly Property SubItems As SubItemsCollection
+        Private _Enabled As Boolean = True
+        ''' <summary>A disabled item is shown grey.</summary>
+        Public Property Enabled As Boolean
+            Get
+                Return _Enabled
+            End Get
+            Set(value As Boolean)
+                _Enabled = value
+                ForeColor = If(value, SystemColors.WindowText, SystemColors.GrayText)
+            End Set
+        End Property
         ''' <summary>The item's check box (Checked of the ListViewItem).</summary>
         Public Property CheckState As CheckState
             Get
@@ -612,6 +706,9 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub New(value As Object, subItems As Object())
             Me.New()
             Me.Value = value
+        End Sub
+        Public Sub New(value As Object, subItems As Object(), appearance As Appearance)
+            Me.New(value, subItems)
         End Sub
         ''' <summary>An item with its key; the key is also its text until Value is set.</summary>
         Public Sub New(key As String)
@@ -687,34 +784,51 @@ Namespace Infragistics.Win.UltraWinListView
     End Class
     Public Class SelectedItemsCollection
         Implements IEnumerable
-        Private ReadOnly _base As ListView.SelectedListViewItemCollection
-        Friend Sub New(b As ListView.SelectedListViewItemCollection)
-            _base = b
+        Private ReadOnly _owner As ListView
+        Friend Sub New(owner As ListView)
+            _owner = owner
         End Sub
+        ''' <summary>The items marked selected, also while the list has no window yet (a hidden panel).</summary>
+        Private Function Selected() As List(Of UltraListViewItem)
+            Return _owner.Items.Cast(Of ListViewItem).Where(Function(i) i.Selected).Cast(Of UltraListViewItem).ToList
+        End Function
         Default Public ReadOnly Property Item(index As Integer) As UltraListViewItem
             Get
-                Return CType(_base(index), UltraListViewItem)
+                Return Selected()(index)
             End Get
         End Property
         Public ReadOnly Property Count As Integer
             Get
-                Return _base.Count
+                Return Selected().Count
             End Get
         End Property
         Public Sub Clear()
-            _base.Clear()
+            For Each i In Selected()
+                i.Selected = False
+            Next
         End Sub
         Public Sub Add(item As UltraListViewItem)
             item.Selected = True
         End Sub
+        ''' <summary>Selects the item; with clearExistingSelection the others are unselected first.</summary>
+        Public Sub Add(item As UltraListViewItem, clearExistingSelection As Boolean)
+            If clearExistingSelection Then Clear()
+            item.Selected = True
+        End Sub
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _base.Cast(Of UltraListViewItem).ToList.GetEnumerator
+            Return Selected().GetEnumerator
         End Function
     End Class
 
     Public Class ItemSelectionChangingEventArgs : Inherits CancelEventArgs
     End Class
     Public Class ItemSelectionChangedEventArgs : Inherits EventArgs
+        Public Sub New()
+        End Sub
+        Public Sub New(selectedItems As SelectedItemsCollection)
+            Me.SelectedItems = selectedItems
+        End Sub
+        Public ReadOnly Property SelectedItems As SelectedItemsCollection
     End Class
     Public Class ItemCheckStateChangingEventArgs : Inherits CancelEventArgs
         Public Sub New(item As UltraListViewItem, newValue As CheckState)
@@ -738,6 +852,7 @@ Namespace Infragistics.Win.UltraWinListView
     End Class
     Public Class ItemSettings
         Public Property HideSelection As Boolean
+        Public Property AllowEdit As DefaultableBoolean
         Public Property SelectionType As SelectionType
         Public Property HotTracking As Boolean
         Public Property Appearance As New Appearance
@@ -763,6 +878,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property ColumnHeaderStyle As HeaderStyle
         Public Property ImageSize As Size
         Public Property AutoFitColumns As Integer
+        Public Property ItemSize As Size
     End Class
 
     ''' <summary>List view on a ListView; the main column and the sub-item columns are its columns.</summary>
@@ -778,7 +894,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Event ItemActivating As EventHandler(Of ItemActivatingEventArgs)
         Public Sub New()
             Items = New ItemsCollection(MyBase.Items)
-            SelectedItems = New SelectedItemsCollection(MyBase.SelectedItems)
+            SelectedItems = New SelectedItemsCollection(Me)
             MainColumn = New UltraListViewMainColumn With {.Key = "MainColumn", .Text = ""}
             AddHandler SubItemColumns.CollectionChanged, Sub() ShowColumns()
             HideSelection = False
@@ -866,7 +982,7 @@ Namespace Infragistics.Win.UltraWinListView
         Protected Overrides Sub OnItemSelectionChanged(e As ListViewItemSelectionChangedEventArgs)
             RaiseEvent ItemSelectionChanging(Me, New ItemSelectionChangingEventArgs)
             MyBase.OnItemSelectionChanged(e)
-            RaiseEvent ItemSelectionChanged(Me, New ItemSelectionChangedEventArgs)
+            RaiseEvent ItemSelectionChanged(Me, New ItemSelectionChangedEventArgs(SelectedItems))
         End Sub
         Protected Overrides Sub OnItemCheck(e As ItemCheckEventArgs)
             Dim a As New ItemCheckStateChangingEventArgs(CType(MyBase.Items(e.Index), UltraListViewItem), e.NewValue)
@@ -908,6 +1024,39 @@ Namespace Infragistics.Win.UltraWinProgressBar
         Public Property ShowInTaskbar As Boolean
         Public Property Text2 As String
         Public Shadows Property BorderStyle As UIElementBorderStyle
+        ''' <summary>Every style draws as the Windows Forms continuous bar.</summary>
+        Public Shadows Property Style As ProgressBarStyle
+        ' The range may go below zero (Windows Forms' bar may not): the bar below shows it shifted.
+        Private _Minimum As Integer = 0, _Maximum As Integer = 100, _Value As Integer = 0
+        Public Shadows Property Minimum As Integer
+            Get
+                Return _Minimum
+            End Get
+            Set(value As Integer)
+                _Minimum = value : ShowRange()
+            End Set
+        End Property
+        Public Shadows Property Maximum As Integer
+            Get
+                Return _Maximum
+            End Get
+            Set(value As Integer)
+                _Maximum = value : ShowRange()
+            End Set
+        End Property
+        Public Shadows Property Value As Integer
+            Get
+                Return _Value
+            End Get
+            Set(value As Integer)
+                _Value = value : ShowRange()
+            End Set
+        End Property
+        Private Sub ShowRange()
+            MyBase.Minimum = 0
+            MyBase.Maximum = Math.Max(0, _Maximum - _Minimum)
+            MyBase.Value = Math.Min(MyBase.Maximum, Math.Max(0, _Value - _Minimum))
+        End Sub
     End Class
 End Namespace
 
@@ -947,12 +1096,15 @@ Namespace Infragistics.Win.UltraActivityIndicator
         Public Sub Start()
             AnimationEnabled = True
         End Sub
-        ''' <summary>Starts the animation; the argument (reset the marquee first) changes nothing here.</summary>
-        Public Sub Start(reset As Boolean)
+        ''' <summary>Starts the animation; resetPosition is accepted (the marquee restarts by itself).</summary>
+        Public Sub Start(resetPosition As Boolean)
             Start()
         End Sub
         Public Sub [Stop]()
             AnimationEnabled = False
+        End Sub
+        Public Sub [Stop](resetPosition As Boolean)
+            [Stop]()
         End Sub
     End Class
 End Namespace

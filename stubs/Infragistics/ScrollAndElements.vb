@@ -1,6 +1,6 @@
 ' Stand-in for Infragistics members around scrolling and element events: the grid's row scroll
-' region (the first row shown), the element events' arguments, the toolbar's key-press arguments
-' and the explorer bar's container panel.
+' region (the first row shown), the element events' arguments and the toolbar's key-press
+' arguments.
 Namespace Infragistics.Win
     ''' <summary>The element of a whole control; it keeps the element the mouse entered last.</summary>
     Public Class ControlUIElementBase
@@ -43,17 +43,3 @@ Namespace Infragistics.Win.UltraWinToolbars
     End Class
 End Namespace
 
-Namespace Infragistics.Win.UltraWinExplorerBar
-    ''' <summary>The panel that a group shows as its container.</summary>
-    Public Class UltraExplorerBarContainerControl
-        Inherits Panel
-    End Class
-End Namespace
-
-Namespace Infragistics.Win.UltraWinScrollBar
-    ''' <summary>The look of a scroll bar; kept only.</summary>
-    Public Class ScrollBarLook
-        Public Property Appearance As New Appearance
-        Public Property ViewStyle As Integer
-    End Class
-End Namespace

@@ -9,10 +9,22 @@ Namespace Enums
         [New] = _New
         Insert_New_Row = _New
         Update = _Edit
-        Add = _New
+        ' Names the parts' forms use for the same two modes.
+        Add = 1
+        AddMode = 1
+        NewDoc = 1
+        SaveNew = 1
+        EditNew = 1
+        acAdd = 1
+        novy_zaznam = 1
+        Vkladani_dokladu = 1
+        Edit = 2
+        EditMode = 2
+        acEdit = 2
+        editovat_zaznam = 2
+        pouzePreferovat = 2
         NewT = _New
         NewRecord = _New
-        Edit = _Edit
         EditT = _Edit
         EditRecord = _Edit
     End Enum

@@ -9,6 +9,8 @@ Public Class AX_Doklad
         Dodaci_list = 1
         Dodavatel = 2
         [Double] = 3
+        ' Jmeno, ktere uklada navrhar 046 (Karta_CRM).
+        BSP = Standard
     End Enum
 
     Friend WithEvents LblDoklad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

@@ -15,6 +15,16 @@ Partial Public Class CoreOld
         stText = [Default]
         Text = [Default]
         _NA = None
+        cstNone = None
+        cn_None = None
+        cst_None = None
+        cnt_SortNone = None
+        NoSort = None
+        NoneType = None
+        Auto = None
+        cnts_Name = [Default]
+        csstName = [Default]
+        Key = ByCode
     End Enum
 
     ''' <summary>Smer razeni polozek v Ciselnik.FillList.</summary>
@@ -24,5 +34,14 @@ Partial Public Class CoreOld
         soAscending = Ascending
         Vzestupne = Ascending
         soDescending = Descending
+        ASC = Ascending
+        csoAscending = Ascending
+        AToZ = Ascending
+        cn_Asc = Ascending
+        cnso_Ascending = Ascending
+        cnt_SortAscending = Ascending
+        cso_Ascending = Ascending
+        ssByName = Ascending
+        sort_desc = Descending
     End Enum
 End Class

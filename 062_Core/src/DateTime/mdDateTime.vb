@@ -2,7 +2,7 @@ Namespace DateTime
 ''' <summary>
 ''' Kalendar: statni svatky podle seznamu svatku (KALENDAR_SeznamSvatku, mesic a den).
 ''' </summary>
-Public Module mdDateTime
+Partial Public Module mdDateTime
 
     ''' <summary>True, kdyz hodnota je platne datum (ne prazdna, ne Nothing).</summary>
     Public Function IsDateTime(ByVal Value As Object) As Boolean
@@ -28,6 +28,12 @@ Public Module mdDateTime
         Finally
             Core.NETCore.Database.Close(cm)
         End Try
+    End Function
+
+    ''' <summary>Datum a cas z textu; text, ktery neni datem, vraci prazdne datum (Nothing).</summary>
+    Public Function DateTimeFromString(ByVal Text As String) As Date
+        If IsDate(Text) Then Return CDate(Text)
+        Return Nothing
     End Function
 
 End Module

@@ -3,6 +3,10 @@ Namespace Enums
 ''' Stav aplikace, ktery drzi CoreProperties.CoreInfo.State.
 ''' </summary>
 Public Enum SystemState
+    ''' <summary>Stav neni znam (navrhar).</summary>
+    Unknown = -1
+    ''' <summary>Bez pripojenych dat.</summary>
+    NoData = 3
     AP_STARTING = 0
     AP_WORKING = 1
     AP_ENDING = 2
@@ -10,8 +14,15 @@ Public Enum SystemState
     Runtime = AP_WORKING
     ''' <summary>Jadro je pripravene (po prihlaseni), jako AP_WORKING.</summary>
     Initialized = AP_WORKING
+    ''' <summary>Program bezi (po prihlaseni), jako AP_WORKING.</summary>
+    BEZI = AP_WORKING
+    ''' <summary>Program zpracovava doklady (po prihlaseni), jako AP_WORKING; pokladna se nacita jen v nem.</summary>
+    Transaction = AP_WORKING
+    ''' <summary>Edice programu podle licence (zkusebni, premium); start je tady nenastavuje.</summary>
+    Trial = 10
+    Premium = 11
     ''' <summary>Edice programu, na kterou se ptaji casti (ucetnictvi); zde bezi plna verze NET.</summary>
-    NET = 10
-    Lite = 11
+    NET = 12
+    Lite = 13
 End Enum
 End Namespace

@@ -84,14 +84,14 @@ Public Module UI
     ''' <summary>
     ''' Naplni seznam kvalitami tisku a vybere Selected.
     ''' </summary>
-    Public Sub GetList_Quality(ByVal Combo As UltraComboEditor, ByVal Selected As Quality)
+    Public Sub GetList_Quality(ByVal Combo As UltraComboEditor, Optional ByVal Selected As Quality = Quality.Default)
         FillEnum(Combo, GetType(Quality), CInt(Selected))
     End Sub
 
     ''' <summary>
     ''' Naplni seznam zdroji papiru a vybere Selected.
     ''' </summary>
-    Public Sub GetList_PaperSource(ByVal Combo As UltraComboEditor, ByVal Selected As PrintPaperSource)
+    Public Sub GetList_PaperSource(ByVal Combo As UltraComboEditor, Optional ByVal Selected As PrintPaperSource = PrintPaperSource.Default)
         FillEnum(Combo, GetType(PrintPaperSource), CInt(Selected))
     End Sub
 
@@ -99,6 +99,22 @@ Public Module UI
     ''' Nastaveni tiskopisu IDReport (tiskarna, pocet kopii, kvalita a zdroj papiru) v dialogu;
     ''' OK ho ulozi do jeho radku v PRINT_Report, odkud ho cte SettingForPrint.DocumentSetting.
     ''' </summary>
+    ''' <summary>
+    ''' Tisk zaznamu ID: nahled prvniho tiskopisu skupiny ID_Skupina, vyber radku prvni tabulky
+    ''' sestavy s timto ID. Skupina bez tiskopisu to ohlasi.
+    ''' </summary>
+    Public Sub PrintDialog(ByVal ID_Skupina As Integer, ByVal ID As Integer, ByVal Nazev As String, ByVal Owner As IWin32Window)
+        Dim Tiskopisy As New UltraComboEditor
+        GetList_AvailableDocs(ID_Skupina, Tiskopisy, -1)
+        If Tiskopisy.SelectedItem Is Nothing Then
+            Ixleza.Controls.UI.MsgboxTranslated("Pro tento doklad není k dispozici žádný tiskopis.", MsgBoxStyle.Information, Nothing, "")
+            Exit Sub
+        End If
+        Dim DocID As Integer = CInt(Tiskopisy.SelectedItem.DataValue)
+        Dim Tabulka As String = IO.GetReport(DocID).Database.Tables.Select(Function(t) t.Name).FirstOrDefault
+        Print.NahledTisk(DocID, "{" & Tabulka & ".ID}=" & ID, DocName:=Nazev)
+    End Sub
+
     Public Sub EditReportSeting(ByVal IDReport As Integer)
         Dim S = Global.Core.Setting.SettingForPrint.DocumentSetting(IDReport)
         Dim F As New Form With {.Text = S.DocName, .Width = 360, .Height = 220, .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent}
@@ -150,6 +166,31 @@ Public Module UI
         Next
         If SelectFirst AndAlso Combo.Items.Count > 0 Then Combo.SelectedIndex = 0
     End Sub
+
+    ''' <summary>
+    ''' Tiskovy dialog zaznamu ID: volba tiskopisu skupiny ID_Skupina a tiskarny, tisk pres Print s ID
+    ''' jako dotazem tiskopisu. Vraci True, kdyz se tisk odeslal.
+    ''' </summary>
+    Public Function PrintDialog(ByVal ID_Skupina As Integer, ByVal ID As String, ByVal Titulek As String, ByVal Owner As Form, ByVal IDPartner As Integer) As Boolean
+        Using f As New Form With {.Text = Titulek, .Width = 420, .Height = 170, .StartPosition = FormStartPosition.CenterParent, .FormBorderStyle = FormBorderStyle.FixedDialog, .MinimizeBox = False, .MaximizeBox = False}
+            Dim cboDoc As New UltraComboEditor With {.Name = "cboTiskopis", .Dock = DockStyle.Top}
+            Dim cboPrinter As New UltraComboEditor With {.Name = "cboTiskarna", .Dock = DockStyle.Top}
+            Dim ok As New Button With {.Name = "btnTisk", .Text = Ixleza.Controls.TSaver.TranslateObject("Tisk"), .Dock = DockStyle.Bottom, .DialogResult = DialogResult.OK}
+            f.Controls.Add(cboPrinter)
+            f.Controls.Add(cboDoc)
+            f.Controls.Add(ok)
+            f.AcceptButton = ok
+            GetList_AvailableDocs(ID_Skupina, cboDoc, -1, False, True)
+            GetList_Printers(cboPrinter)
+            If f.ShowDialog(Owner) <> DialogResult.OK OrElse cboDoc.SelectedItem Is Nothing Then Return False
+            Return Print.Print(CInt(cboDoc.SelectedItem.DataValue), Titulek, ID, Printer:=CStr(cboPrinter.Value & ""))
+        End Using
+    End Function
+
+    ''' <summary>Tiskovy dialog zaznamu ID jako modalni okno nad Owner (jako PrintDialog).</summary>
+    Public Function PrintDialogModal(ByVal ID_Skupina As Integer, ByVal ID As String, ByVal Titulek As String, ByVal Owner As Form, ByVal IDPartner As Integer) As Boolean
+        Return PrintDialog(ID_Skupina, ID, Titulek, Owner, IDPartner)
+    End Function
 
 End Module
 End Namespace

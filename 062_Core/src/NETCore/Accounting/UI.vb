@@ -33,20 +33,26 @@ Public Class UI
                          If r Is Nothing Then Return Nothing
                          Return Cisla.FirstOrDefault(Function(p) p.Value = Trim(r(Sloupec) & "")).Key
                      End Function
-        Using f As New FrmUpravaZaznamu(If(ID > 0, "Zápis deníku", "Nový zápis deníku"))
-            f.PridatDatum("Datum", "Datum", If(r Is Nothing, Now.Date, r("Datum")))
-            f.PridatVyber("MD", "Účet MD", Ucty, IDUctu("UCT_MD_Raw"))
-            f.PridatVyber("DL", "Účet DAL", Ucty, IDUctu("UCT_DL_Raw"))
-            f.PridatCislo("Castka", "Částka", If(r Is Nothing, 0, r("UCT_MD_Castka")), 2)
-            f.PridatText("Text", "Text", If(r Is Nothing, "", r("Text")), 255)
+        Dim Pole As New List(Of EditorZaznamu.Pole) From {
+            New EditorZaznamu.Pole("Datum", "Datum", EditorZaznamu.TypPole.Datum),
+            New EditorZaznamu.Pole("MD", "Účet MD", EditorZaznamu.TypPole.Vyber) With {.Polozky = Ucty, .Povinne = True},
+            New EditorZaznamu.Pole("DL", "Účet DAL", EditorZaznamu.TypPole.Vyber) With {.Polozky = Ucty, .Povinne = True},
+            New EditorZaznamu.Pole("Castka", "Částka", EditorZaznamu.TypPole.Cislo),
+            New EditorZaznamu.Pole("Text", "Text") With {.MaxDelka = 255}}
+        Dim Puvodni As New Dictionary(Of String, Object) From {
+            {"Datum", If(r Is Nothing, Now.Date, r("Datum"))}, {"MD", IDUctu("UCT_MD_Raw")}, {"DL", IDUctu("UCT_DL_Raw")},
+            {"Castka", If(r Is Nothing, 0, r("UCT_MD_Castka"))}, {"Text", If(r Is Nothing, "", r("Text"))}}
+        Using f As New EditorZaznamu(If(ID > 0, "Zápis deníku", "Nový zápis deníku"), Pole, Puvodni)
             f.Kontrola = Function(d)
-                             If CInt(d.Hodnota("MD")) < 0 OrElse CInt(d.Hodnota("DL")) < 0 Then Return "Vyberte účty MD a DAL."
-                             If CDec(d.Hodnota("Castka")) = 0 Then Return "Částka je povinná."
+                             Dim h = d.Hodnoty
+                             If IsDBNull(h("MD")) OrElse IsDBNull(h("DL")) Then Return "Vyberte účty MD a DAL."
+                             If IsDBNull(h("Castka")) OrElse CDec(h("Castka")) = 0 Then Return "Částka je povinná."
                              Return ""
                          End Function
-            If Not f.Potvrdit() Then Return 0
-            Dim MD As String = Cisla(CInt(f.Hodnota("MD"))), DL As String = Cisla(CInt(f.Hodnota("DL")))
-            Dim Hodnoty As Object() = {f.Hodnota("Datum"), "000-000-" & MD & "-000", MD, "000-000-" & DL & "-000", DL, f.Hodnota("Castka"), f.Hodnota("Text"), CurrentConnection.mdCurrent.User.ID, ID}
+            If f.ShowDialog() <> DialogResult.OK Then Return 0
+            Dim v As Dictionary(Of String, Object) = f.Hodnoty
+            Dim MD As String = Cisla(CInt(v("MD"))), DL As String = Cisla(CInt(v("DL")))
+            Dim Hodnoty As Object() = {v("Datum"), "000-000-" & MD & "-000", MD, "000-000-" & DL & "-000", DL, v("Castka"), v("Text") & "", CurrentConnection.mdCurrent.User.ID, ID}
             If ID > 0 Then
                 Tabulka("UPDATE UCTO_Denik SET Datum=@P0, UCT_MD=@P1, UCT_MD_Raw=@P2, UCT_DL=@P3, UCT_DL_Raw=@P4, UCT_MD_Castka=@P5, UCT_DL_Castka=@P5, Castka=@P5, Text=@P6 WHERE ID=@P8", Hodnoty)
                 Return ID

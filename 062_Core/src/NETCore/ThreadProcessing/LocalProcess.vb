@@ -30,6 +30,8 @@ Public Class LocalProcess
     Public Event AsyncOperationEnd()
     ''' <summary>Vysledek prikazu (Command) typu DataSet nebo Recordset.</summary>
     Public Event DataSetLoaded(ByVal ds As DataSet)
+    ''' <summary>Proces se spustil nebo skoncil (IsWorking).</summary>
+    Public Event ProcessStateChanged(ByVal p As LocalProcess)
 
     Private WithEvents bw As New BackgroundWorker With {.WorkerReportsProgress = True, .WorkerSupportsCancellation = True}
 
@@ -62,8 +64,16 @@ Public Class LocalProcess
     End Property
 
     Public Sub Start()
+        Start(Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Spusti proces; Argument dostane DoWork v e.Argument.
+    ''' </summary>
+    Public Sub Start(ByVal Argument As Object)
         RaiseEvent AsyncOperationBegin()
-        bw.RunWorkerAsync()
+        bw.RunWorkerAsync(Argument)
+        RaiseEvent ProcessStateChanged(Me)
     End Sub
 
     ''' <summary>
@@ -112,6 +122,7 @@ Public Class LocalProcess
             RaiseEvent JustDoWorkCompleted(e.Result, False)
         End If
         RaiseEvent AsyncOperationEnd()
+        RaiseEvent ProcessStateChanged(Me)
     End Sub
 
 End Class

@@ -13,5 +13,50 @@ Public Class Sklady
             Return Strediska.Stredisko.NazevZaznamu("SELECT Number, Name FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", "Name", ID, SCislem)
         End Get
     End Property
+    ''' <summary>Stredisko skladu (PROVOZOVNY_CIS_Sklady.ID_Stredisko); -1, kdyz neni.</summary>
+    Public Shared Function IDStredisko(ByVal IDSklad As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT ID_Stredisko FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDSklad)
+            Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
+            Return If(v > 0, v, -1)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+
+    ''' <summary>
+    ''' Zobrazeni stavu skladu v katalogu (e-shop, TecDoc): hlavnim skladem je sklad aktualni relace.
+    ''' </summary>
+    Public Shared ReadOnly Property EshopStockConfiguration As InterfaceDefinition.StockViewSetting
+        Get
+            Dim S As New InterfaceDefinition.StockViewSetting(True)
+            S.HlavniSkladID = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad
+            Return S
+        End Get
+    End Property
+    ''' <summary>True, kdyz je sklad hlavni (IsMainStock=1).</summary>
+    Public Shared Function JeHlavni(ByVal ID As Integer) As Boolean
+        Dim cm As New SqlClient.SqlCommand("SELECT count(*) FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID AND isnull(IsMainStock,0)=1", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return CInt(cm.ExecuteScalar) > 0
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Hlavni sklad podskladu (jeho ID_Parent); hlavni sklad vrati sam sebe.</summary>
+    Public Shared Function IDHlavniSkladPodskladu(ByVal ID As Integer) As Integer
+        Dim cm As New SqlClient.SqlCommand("SELECT ID_Parent FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Dim Parent As Integer = CInt(Val(cm.ExecuteScalar & ""))
+            Return If(Parent > 0, Parent, ID)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

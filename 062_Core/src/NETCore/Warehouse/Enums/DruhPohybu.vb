@@ -1,8 +1,12 @@
 Namespace NETCore.Warehouse.Enums
 ''' <summary>
-''' Druh skladoveho pohybu (DOKLADY_Prijemky.ID_Typ): 1 prijemka, 2 vydejka (viz enumDoklady_Types).
+''' Druh skladoveho pohybu (DOKLADY_Prijemky.ID_Typ), jak ho cisluje Core.Shared.NETCore.Sklad.Enums.DruhPohybu (038).
 ''' </summary>
 Public Enum DruhPohybu
+    Prijem = 1
+    Vydej = 2
+    PrevodZeSkladu = 3
+    PrevodNaSklad = 4
     Prijemka = 1
     Vydejka = 2
 End Enum

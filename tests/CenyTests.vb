@@ -1,0 +1,261 @@
+Imports System.Windows.Forms
+Imports Infragistics.Win.UltraWinGrid
+Imports Infragistics.Win.UltraWinTree
+
+''' <summary>
+''' Price lists (043 IxleZaCeny) on the SQL Server stand-in: PriceMgm (frmPriceManager) sets a
+''' discount of a price level, cenpreh (frmStat_Rozdily_NC_SC) lists the stock cards whose FIFO cost is
+''' above the list purchase price and proposes their counter price from the supplier's margin.
+''' </summary>
+<Collection("Start")>
+Public Class CenyTests
+    Implements IDisposable
+
+    Private ReadOnly Dodavatel As Integer
+    Private ReadOnly Skupina As Integer
+    Private ReadOnly Produkt As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        ' The seeded admin (a supervisor) is logged in; NoMainForm stands for the main window.
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 2, 1, "Admin", "", True, "admin", 0, 0, Core.Login.Enums.LoginTypes.NamePassword, Core.Login.Enums.InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Dodavatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel_Zkratka, JeDodavatel_Zbozi) VALUES (N'Ceny Test s.r.o.', N'CT', 1); SELECT SCOPE_IDENTITY()"))
+        Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, TecDoc_BrandName) VALUES (1, N'CT-100', N'CTBRAND'); SELECT SCOPE_IDENTITY()"))
+        Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, Cena_Nakupni, ID_Dodavatel) VALUES (2, @ID, N'CT-100', 100, " & Dodavatel & "); SELECT SCOPE_IDENTITY()", Skupina))
+        Value("INSERT INTO SKLAD_Karty (ID_Produkt, ID_Sklad, MJ_FIFO, FIFO_Cena) VALUES (@ID, (SELECT min(ID) FROM PROVOZOVNY_CIS_Sklady), 2, 120)", Produkt)
+        Value("INSERT INTO SKLAD_Produkty_Ceny (ID_Produkt, ID_Hladina, Cena_Prodejni) VALUES (@ID, 0, 150)", Produkt)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE SKLAD_Karty WHERE ID_Produkt=@ID; DELETE SKLAD_Produkty_Ceny WHERE ID_Produkt=@ID", Produkt)
+        Value("DELETE SKLAD_Produkty WHERE ID=@ID OR ID_Parent=@ID", Skupina)
+        Value("DELETE SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=@ID; DELETE SYSTEM_Kontakty_Ceny_Marze WHERE ID_Kontakt=@ID; DELETE SYSTEM_Kontakty WHERE ID=@ID", Dodavatel)
+    End Sub
+
+    Private Shared Sub Edit(Cell As UltraTreeNodeCell, Text As String)
+        Cell.EnterEditMode()
+        Cell.Editor.Text = Text
+        Cell.ExitEditMode()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Hladina(Slevy As UltraTree, Nazev As String) As UltraTreeNode
+        For Each n As UltraTreeNode In Slevy.Nodes
+            If n.Cells("Nazev").Value & "" = Nazev Then Return n
+        Next
+        Return Nothing
+    End Function
+
+    ' Opens the screen as MainForm's RunModuleInternal does for PriceMgm and cenpreh: both check right 227.
+    Private Shared Function Open(Of T As Form)(Make As Func(Of T)) As T
+        Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(227))
+        Dim F = Make()
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    ' Picks the supplier in the price manager's list of suppliers (the only row selected).
+    Private Shared Sub Vybrat(Struktura As Control, ID As Integer)
+        Dim Rows = Find(Of UltraGrid)(Struktura, "Grd").Rows.Cast(Of UltraGridRow).ToList
+        For Each r In Rows.Where(Function(x) CInt(x.Cells("ID").Value) <> ID)
+            r.Selected = False
+        Next
+        Rows.Single(Function(r) CInt(r.Cells("ID").Value) = ID).Selected = True
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub PriceMgm_DiscountOfAPriceLevelIsSavedAndEmptiedAgain()
+        Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
+            Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
+            ' The supplier is picked in the suppliers' list.
+            Vybrat(Struktura, Dodavatel)
+            Dim Slevy = Find(Of UltraTree)(Find(Of IxleZa.Ceny.ctlSlevy)(Struktura, "CtlSlevy1"), "treeStructure")
+            Dim Tree = Struktura.Controls.Find("treeStructure", True).OfType(Of UltraTree).First(Function(c) c IsNot Slevy)
+            ' The supplier's whole structure (node -1) opens its discounts per price level.
+            Tree.SelectedNode = Tree.Nodes(0)
+            Application.DoEvents()
+            Dim Velko = Hladina(Slevy, "Velkoobchod")
+            Assert.Equal(10.0, CDbl(Velko.Cells("RabatOrig").Value))
+            Edit(Velko.Cells("Rabat"), "15")
+            Dim IDHladina = CInt(Val(Velko.Key))
+            Assert.Equal(15.0, CDbl(Value("SELECT Rabat_Procenta FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=" & Dodavatel & " AND ID_Skupina=-1 AND ID_Skupina_Typ=-1 AND ID_Hladina=@ID", IDHladina)))
+            ' 038's price engine gives the supplier's product this discount at that level.
+            Assert.Equal(15.0, Core.Shared.NETCore.Ceny.Prodejni.Zakaznika.GetBaseDiscount(Produkt, Dodavatel, IDHladina, -1, -1).DiscountPercent)
+            ' Emptying both values removes the level's row.
+            Edit(Hladina(Slevy, "Velkoobchod").Cells("Rabat"), "")
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=" & Dodavatel & " AND ID_Hladina=@ID", IDHladina)))
+            ' Without it the level's own discount applies again.
+            Assert.Equal(10.0, Core.Shared.NETCore.Ceny.Prodejni.Zakaznika.GetBaseDiscount(Produkt, Dodavatel, IDHladina, -1, -1).DiscountPercent)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PriceMgm_GroupMarginsFollowThePriceArea()
+        Dim Skup = CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev) VALUES (1, -1, N'Filtry CT'); SELECT SCOPE_IDENTITY()"))
+        Dim Oblast = CInt(Value("INSERT INTO GLOBAL_PriceAreas (Nazev) VALUES (N'Slovensko CT'); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (" & Dodavatel & ", @ID, 1, 25)", Skup)
+            Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta, ID_Area) VALUES (" & Dodavatel & ", @ID, 1, 40, " & Oblast & ")", Skup)
+            Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
+                Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
+                Vybrat(Struktura, Dodavatel)
+                Dim Slevy = Find(Of UltraTree)(Find(Of IxleZa.Ceny.ctlSlevy)(Struktura, "CtlSlevy1"), "treeStructure")
+                Dim Tree = Struktura.Controls.Find("treeStructure", True).OfType(Of UltraTree).First(Function(c) c IsNot Slevy)
+                ' The base price list (no area) holds 25 %, the area's own list 40 %.
+                Assert.Equal(25.0, CDbl(Tree.GetNodeByKey(CStr(Skup)).Cells("Marze").Value))
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Struktura, "cboRegionlaniCenik").Value = Oblast
+                Application.DoEvents()
+                Assert.Equal(40.0, CDbl(Tree.GetNodeByKey(CStr(Skup)).Cells("Marze").Value))
+            End Using
+        Finally
+            Value("DELETE SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", Skup)
+            Value("DELETE GLOBAL_PriceAreas WHERE ID=@ID", Oblast)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PriceMgm_APriceAreaAddedInItsEditorIsOfferedAsPriceList()
+        Try
+            Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
+                Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
+                Dialogs(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(Struktura, "btnPriceAreas"), {EventArgs.Empty}),
+                        Sub(Dlg)
+                            ' The areas' list: Nový opens the editor, then the list is closed.
+                            CType(Find(Of ToolStrip)(Dlg, "Nastroje").Items("BtnNovy"), ToolStripButton).PerformClick()
+                            Dlg.Close()
+                        End Sub,
+                        Sub(Dlg)
+                            Find(Of TextBox)(Dlg, "Nazev").Text = "Rakousko CT"
+                            Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                        End Sub)
+                Dim Ceniky = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Struktura, "cboRegionlaniCenik")
+                Assert.Contains("Rakousko CT", Ceniky.Items.Cast(Of Infragistics.Win.ValueListItem).Select(Function(i) i.DisplayText))
+                ' The list price stays the one chosen before (the base price list).
+                Assert.Equal(-1, CInt(Ceniky.SelectedItem.DataValue))
+            End Using
+        Finally
+            Value("DELETE GLOBAL_PriceAreas WHERE Nazev=N'Rakousko CT'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PriceMgm_ReferencePriceRuleIsSavedWithItsSuppliersInOrder()
+        Try
+            Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
+                Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
+                Dim Seznam As New List(Of String)
+                ' The rules' list opens the editor of a new rule and, once it is saved, lists it.
+                Dialogs(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(Struktura, "btnRCRules"), {EventArgs.Empty}),
+                        Sub(Dlg)
+                            Click(Dlg, "Nové")
+                            Seznam.AddRange(Find(Of Infragistics.Win.UltraWinListView.UltraListView)(Dlg, "lstDodavatele").Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).Select(Function(i) CStr(i.Value)))
+                            Dlg.Close()
+                        End Sub,
+                        Sub(Dlg)
+                            Find(Of Ixleza.Controls.ITextEditor)(Dlg, "txtNazev").Text = "Pravidlo CT"
+                            Dim Lst = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(Dlg, "lstDodavatele")
+                            Lst.Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).Single(Function(i) i.Key = CStr(Dodavatel)).CheckState = CheckState.Checked
+                            Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                        End Sub)
+                Assert.Contains("Pravidlo CT", Seznam)
+            End Using
+            Dim Obsah = CStr(Value("SELECT RuleContent FROM SKLAD_Produkty_Cena_RCRules WHERE RuleName=N'Pravidlo CT'"))
+            Dim Pravidlo As New Core.NETCore.Ceny.Nakupni.Skupinove.RefferencePriceRule("Pravidlo CT", Core.NETCore.Ceny.Nakupni.Skupinove.RefferencePriceRule.Modes.NDP, 0, Obsah)
+            Assert.Equal({Dodavatel}, Pravidlo.Rules.Select(Function(r) r.RuleID).ToArray)
+            Assert.Equal(1, Pravidlo.Rules(0).RuleIndex)
+        Finally
+            Value("DELETE SKLAD_Produkty_Cena_RCRules WHERE RuleName=N'Pravidlo CT'")
+        End Try
+    End Sub
+
+    Private Shared Sub Click(F As Control, Caption As String)
+        Dim Items As New List(Of ToolStripItem)
+        Dim Walk As Action(Of ToolStripItemCollection) = Sub(col)
+                                                              For Each i As ToolStripItem In col
+                                                                  Items.Add(i)
+                                                                  If TypeOf i Is ToolStripDropDownItem Then Walk(CType(i, ToolStripDropDownItem).DropDownItems)
+                                                              Next
+                                                          End Sub
+        Dim Stack As New Stack(Of Control)({F})
+        While Stack.Count > 0
+            Dim c = Stack.Pop
+            If TypeOf c Is ToolStrip Then Walk(CType(c, ToolStrip).Items)
+            For Each ch As Control In c.Controls
+                Stack.Push(ch)
+            Next
+        End While
+        Items.First(Function(i) i.Text = Caption).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub Cenpreh_ListsCardsDearerThanTheListPriceWithTheirMargins()
+        Using F = Open(Function() New IxleZa.Ceny.frmStat_Rozdily_NC_SC)
+            Click(F, "Aktualizovat")
+            Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+            Dim Row = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("IDProdukt").Value) = Produkt)
+            Assert.Equal(20.0, CDbl(Row.Cells("Rozdil").Value), 2)
+            Assert.Equal(50.0, CDbl(Row.Cells("MarzeCenik").Value), 2)
+            Assert.Equal(25.0, CDbl(Row.Cells("MarzeSklad").Value), 2)
+        End Using
+    End Sub
+
+    Private Shared Sub Dialogs(Action As Action, ParamArray Steps() As Action(Of Form))
+        Dim Done As New List(Of Form)
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Done.Count >= Steps.Length Then Return
+                                      Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Done.Contains(f))
+                                      If Dlg Is Nothing Then Return
+                                      Done.Add(Dlg)
+                                      Dim S = Steps(Done.Count - 1)
+                                      Dlg.BeginInvoke(New MethodInvoker(Sub() S(Dlg)))
+                                  End Sub
+            Tick.Start()
+            Action()
+            Application.DoEvents()
+            Tick.Stop()
+        End Using
+        Assert.Equal(Steps.Length, Done.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Cenpreh_RecalculationProposesTheCounterPriceFromTheSuppliersMargin()
+        Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (@ID, -1, -1, 30)", Dodavatel)
+        Using F = Open(Function() New IxleZa.Ceny.frmStat_Rozdily_NC_SC)
+            Click(F, "Aktualizovat")
+            Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+            Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("IDProdukt").Value) = Produkt).Selected = True
+            Application.DoEvents()
+            ' The generator asks what to do (counter prices), then whether to reload the list.
+            Dialogs(Sub() Click(F, "Přepočítat ceny"),
+                    Sub(Dlg)
+                        Find(Of CheckBox)(Dlg, "chkNavrhnoutMOC").Checked = True
+                        Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                    End Sub,
+                    Sub(Dlg) Dlg.DialogResult = DialogResult.Yes)
+            Dim Row = Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("IDProdukt").Value) = Produkt)
+            Assert.Equal(130.0, CDbl(Row.Cells("CenaPult").Value))
+            Assert.Equal(30.0, CDbl(Row.Cells("MarzeCenik").Value), 2)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CounterPriceTakesTheMarginOfTheLowestLevelThatHasOne()
+        Dim Podskupina = CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, Nazev) VALUES (2, N'Olejove CT'); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("UPDATE SKLAD_Produkty SET ID_Podskupina=" & Podskupina & " WHERE ID=@ID", Skupina)
+            Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (@ID, -1, -1, 30)", Dodavatel)
+            Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (" & Dodavatel & ", @ID, 2, 20)", Podskupina)
+            Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutPultovouCenuProduktu(Produkt, 1, -1)
+            Assert.Equal(120.0, CDbl(Value("SELECT Cena_Prodejni FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND ID_Produkt=@ID", Produkt)))
+            ' Another area's price list has no margin: its counter price is not made.
+            Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutPultovouCenuProduktu(Produkt, 1, 999)
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND ID_Produkt=@ID", Produkt)))
+        Finally
+            Value("DELETE SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", Podskupina)
+        End Try
+    End Sub
+End Class
