@@ -177,8 +177,6 @@ GO
 
 -- Stock documents (receipts and issues) that closing an inventory writes.
 ALTER TABLE DOKLADY_Prijemky ADD
-    Cislo nvarchar(30) NULL,
-    ID_Stredisko int NULL,
     ID_Objednavka int NULL
 GO
 

@@ -47,12 +47,10 @@ GO
 
 -- Documents: fiscal print marks (FMKontrola) and the internal document's kind.
 ALTER TABLE DOKLADY ADD
-    Castka_Celkem float NULL,
     PrintedOnFiskal int NULL,
     FiskalComputerName nvarchar(100) NULL,
     FiskalPrintDate datetime NULL,
-    ID_TypIntDokladu int NULL,
-    Poznamka nvarchar(500) NULL
+    ID_TypIntDokladu int NULL
 GO
 
 CREATE TABLE DOKLADY_CIS_InterniDoklady (

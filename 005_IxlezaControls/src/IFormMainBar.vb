@@ -910,6 +910,9 @@ Public Class IFormMainBar
         VsechnyZaznamy = 0
         ThisMonth = CurrentMonth
         LAST_MONTH = LastMonth
+        CurrentMonthStart = CurrentMonth
+        MesicVcera = LastMonth
+        Prev_Quarter = LastCompleteQuarter
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

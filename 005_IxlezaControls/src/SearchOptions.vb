@@ -59,4 +59,8 @@ Public Enum SearchOptions
     [Equals] = Exact
     All = Contains
     TOSTART = StartWith
+    Standard = StartWith
+    StartText = StartWith
+    NotSet = StartWith
+    NoOption = StartWith
 End Enum

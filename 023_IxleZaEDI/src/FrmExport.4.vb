@@ -81,7 +81,7 @@ Partial Public Class FrmExport
             ' Cases 9 and 10 read optTypDokladu.CheckedItem.DataValue, which needs a checked item.
             ' The check runs before any export type is looked at, so it applies to every type.
             If optTypDokladu.CheckedIndex < 0 Then
-                UI.MsgboxTranslated(Translator.LocalizedString(34), MsgBoxStyle.Information)
+                Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(34), MsgBoxStyle.Information)
                 Exit Sub
             End If
             ' Each case sets its own folder, filter and suggested name. A type not listed opens

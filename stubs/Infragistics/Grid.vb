@@ -416,6 +416,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
 #Region "Bands and columns"
     Public Class UltraGridBand
+        Public Property CardSettings As New CardSettings
         Public Property AutoPreviewMaxLines As Integer
         Public Property AutoPreviewEnabled As Boolean
         Public Property AutoPreviewField As String = ""
@@ -591,6 +592,7 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class RowLayoutColumnInfo
+        Public Property AllowCellSizing As RowLayoutSizing
         Public Property OriginX As Integer
         Public Property OriginY As Integer
         Public Property SpanX As Integer
@@ -600,7 +602,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property LabelPosition As Integer
         Public Property MinimumCellSize As Size
         Public Property MinimumLabelSize As Size
-        Public Property AllowCellSizing As RowLayoutSizing
         Public Property AllowLabelSizing As RowLayoutSizing
     End Class
 
@@ -680,6 +681,18 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property AllowGroupBy As DefaultableBoolean
         Public Property CellClickAction As CellClickAction
         Public Property TabStop As Boolean = True
+        Public Property HiddenWhenGroupBy As DefaultableBoolean
+        Private _formatInfo As IFormatProvider
+        ''' <summary>Culture (or other format provider) the column's cells are formatted with.</summary>
+        Public Property FormatInfo As IFormatProvider
+            Get
+                Return _formatInfo
+            End Get
+            Set(value As IFormatProvider)
+                _formatInfo = value
+                Apply()
+            End Set
+        End Property
         Private ReadOnly _cellApp As New Appearance
         Public Property CellAppearance As Appearance
             Get
@@ -740,6 +753,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Shown.Visible = Not _hidden
             If _width >= 0 Then Shown.Width = Math.Max(2, _width)
             Shown.DefaultCellStyle.Format = _format
+            If _formatInfo IsNot Nothing Then Shown.DefaultCellStyle.FormatProvider = _formatInfo
             Shown.ReadOnly = (_activation <> Activation.AllowEdit)
             Shown.HeaderText = Header.Caption
             _cellApp.ApplyTo(Shown.DefaultCellStyle)
@@ -1123,10 +1137,13 @@ Namespace Infragistics.Win.UltraWinGrid
             Grid.InvalidateRow(Shown.Index)
         End Sub
         ''' <summary>The appearance of all the row's cells (the row's own appearance).</summary>
-        Public ReadOnly Property CellAppearance As Appearance
+        Public Property CellAppearance As Appearance
             Get
                 Return Appearance
             End Get
+            Set(value As Appearance)
+                Appearance = value
+            End Set
         End Property
         ''' <summary>True once the row is no longer shown by a grid.</summary>
         Public ReadOnly Property Disposed As Boolean

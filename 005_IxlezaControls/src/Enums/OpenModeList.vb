@@ -23,5 +23,9 @@ Namespace Enums
         acEdit = 2
         editovat_zaznam = 2
         pouzePreferovat = 2
+        NewT = _New
+        NewRecord = _New
+        EditT = _Edit
+        EditRecord = _Edit
     End Enum
 End Namespace

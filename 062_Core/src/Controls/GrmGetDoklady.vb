@@ -6,5 +6,6 @@ Public Class GrmGetDoklady
         Vse = -1
         CelyDoklad = 0
         Pouze_zvolene_typy = 1
+        NeZobrazovat = 2
     End Enum
 End Class

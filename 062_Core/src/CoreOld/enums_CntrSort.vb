@@ -11,6 +11,7 @@ Partial Public Class CoreOld
         ByCode = 2
         ' Jmena, ktera casti pouzivaji pro tytez hodnoty.
         stNone = None
+        ZadnyTyp = None
         stText = [Default]
         Text = [Default]
         _NA = None
@@ -20,7 +21,6 @@ Partial Public Class CoreOld
         cnt_SortNone = None
         NoSort = None
         NoneType = None
-        ZadnyTyp = None
         Auto = None
         cnts_Name = [Default]
         csstName = [Default]
@@ -32,11 +32,11 @@ Partial Public Class CoreOld
         Ascending = 1
         Descending = 2
         soAscending = Ascending
+        Vzestupne = Ascending
         soDescending = Descending
         ASC = Ascending
         csoAscending = Ascending
         AToZ = Ascending
-        Vzestupne = Ascending
         cn_Asc = Ascending
         cnso_Ascending = Ascending
         cnt_SortAscending = Ascending

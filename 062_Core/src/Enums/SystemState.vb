@@ -21,5 +21,8 @@ Public Enum SystemState
     ''' <summary>Edice programu podle licence (zkusebni, premium); start je tady nenastavuje.</summary>
     Trial = 10
     Premium = 11
+    ''' <summary>Edice programu, na kterou se ptaji casti (ucetnictvi); zde bezi plna verze NET.</summary>
+    NET = 12
+    Lite = 13
 End Enum
 End Namespace

@@ -60,6 +60,23 @@ Public Module UI
     End Sub
 
     ''' <summary>
+    ''' Naplni seznam tiskarnami nainstalovanymi v tomto pocitaci (bez tiskoveho serveru) a vybere
+    ''' Selected, jinak vychozi tiskarnu systemu.
+    ''' </summary>
+    Public Sub GetList_LocalPrinters(ByVal Combo As UltraComboEditor, Optional ByVal Selected As String = "")
+        Combo.Items.Clear()
+        Try
+            For Each p As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
+                Combo.Items.Add(p, p)
+            Next
+            If Trim(Selected & "").Length = 0 Then Selected = New System.Drawing.Printing.PrinterSettings().PrinterName
+        Catch ex As Exception
+            ' Bez tiskoveho systemu zustane seznam prazdny.
+        End Try
+        SelectByValue(Combo, Selected, True)
+    End Sub
+
+    ''' <summary>
     ''' Jmeno polozky tiskoveho serveru v seznamu tiskaren.
     ''' </summary>
     Public Const PrintServerName As String = "<Tiskový server>"

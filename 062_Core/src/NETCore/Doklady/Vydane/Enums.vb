@@ -30,6 +30,11 @@ Namespace NETCore.Doklady.Vydane.Enums
         DodaciListPrijaty = 15
         EDI = 20
         EDI2015GALLENEX = 21
+        ''' <summary>Druhy dokladu, ktere cte ucetnictvi (028, nastroje preuctovani); Factoring jako v 038.</summary>
+        PrijateDoklady = 3
+        PrijataPlatba = 4
+        ApplikacniList = 5
+        Factoring = 15559
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
@@ -38,6 +43,13 @@ Namespace NETCore.Doklady.Vydane.Enums
         FAV = 2
         FVZ = 2
         _VF_FA = 2
+        Prijate = 1
+        Vydane = 2
+    End Enum
+
+    ''' <summary>Vychozi tiskopisy vydanych dokladu (NETCore.Documents.Settings.Printing.IDBaseReport).</summary>
+    Public Enum VychoziTiskopisy
+        AB_DodaciList = 1
     End Enum
 
     ''' <summary>Typy položek dokladů (DOKLADY_Polozky.ID_Typ, DOKLADY_Polozky_Typy).</summary>

@@ -4,5 +4,6 @@ Namespace NETCore.Doklady.Vydane.Enums
 ''' </summary>
 Public Enum StavUhrady
     Vse = -1
+    NEZADAN = Vse
 End Enum
 End Namespace

@@ -1,0 +1,312 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+Imports IxleZa.Ucto
+
+''' <summary>
+''' 028 accounting, each screen opened as MainForm's RunModuleInternal opens its menu key and
+''' driven through its own controls on the SQL Server stand-in: journal entries entered through
+''' the journal's own dialog, listed, summed and checked, and the other accounting screens on them.
+''' </summary>
+<Collection("Start")>
+Public Class UctoTests
+    Implements IDisposable
+
+    Private ReadOnly Ucty As New List(Of Integer)
+    Private ReadOnly Zapisy As New List(Of Integer)
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('311901', N'Odběratelé test', 1); SELECT SCOPE_IDENTITY()")))
+        Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('604901', N'Tržby test', 4); SELECT SCOPE_IDENTITY()")))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM UCTO_Denik WHERE UCT_MD_Raw IN ('311901', '604901') OR UCT_DL_Raw IN ('311901', '604901')")
+        For Each ID In Ucty
+            Value("DELETE FROM UCTO_Predkontace WHERE ID=@ID", ID)
+        Next
+    End Sub
+
+#Region "Helpers"
+    Private Shared Function Open(Of T As Form)(F As T) As T
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    ''' <summary>Clicks the shown toolbar item with this caption, as the user does.</summary>
+    Private Shared Sub ClickTool(C As Control, Caption As String)
+        Dim Items As New List(Of ToolStripItem)
+        For Each s In All(C).OfType(Of ToolStrip)()
+            Items.AddRange(s.Items.Cast(Of ToolStripItem))
+        Next
+        Items.First(Function(i) i.Text = Caption AndAlso i.Enabled).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Iterator Function All(C As Control) As IEnumerable(Of Control)
+        For Each Ch As Control In C.Controls
+            Yield Ch
+            For Each D In All(Ch)
+                Yield D
+            Next
+        Next
+    End Function
+
+    ''' <summary>Runs Action, which opens the journal entry dialog modally; Fill gets the open dialog.</summary>
+    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.EditorZaznamu))
+        Dim Done As Boolean = False
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Done Then Return
+                                      Dim Dlg = Application.OpenForms.OfType(Of Core.EditorZaznamu).LastOrDefault()
+                                      If Dlg Is Nothing OrElse Not Dlg.Visible Then Return
+                                      Done = True
+                                      Fill(Dlg)
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+        Assert.True(Done)
+    End Sub
+
+    ''' <summary>Fills the entry dialog (date, MD and DAL account by number, amount, text) and confirms it.</summary>
+    Private Shared Function Zapis(Datum As Date, MD As String, DL As String, Castka As Decimal, Text As String) As Action(Of Core.EditorZaznamu)
+        Return Sub(Dlg)
+                   Find(Of DateTimePicker)(Dlg, "Datum").Value = Datum
+                   For Each Pole In {"MD", "DL"}
+                       Dim Cbo = Find(Of ComboBox)(Dlg, Pole)
+                       Cbo.SelectedItem = Cbo.Items.Cast(Of KeyValuePair(Of Integer, String)).First(Function(p) p.Value.StartsWith(If(Pole = "MD", MD, DL)))
+                   Next
+                   Find(Of TextBox)(Dlg, "Castka").Text = Castka.ToString()
+                   Find(Of TextBox)(Dlg, "Text").Text = Text
+                   Find(Of Button)(Dlg, "BtnOK").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Runs Action, which asks whether to delete, and answers Yes.</summary>
+    Private Shared Sub Confirm(Action As Action)
+        Dim Answered As Boolean = False
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Answered Then Return
+                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible Then Continue For
+                                          Dim Yes = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse {"Yes", "Ano"}.Contains(b.Text.Replace("&", "")))
+                                          If Yes IsNot Nothing Then Answered = True : Yes.PerformClick()
+                                      Next
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+        Assert.True(Answered)
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Rows(Grd As UltraGrid) As List(Of UltraGridRow)
+        Return Grd.Rows.Cast(Of UltraGridRow).ToList()
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub UCTO_DENIK_AnEntryEnteredInTheJournalIsListed()
+        Using F = Open(New FrmDenikUcetnichOperaci)
+            WithDialog(Sub() ClickTool(F, "Nová"), Zapis(Now.Date, "311901", "604901", 1500D, "Faktura test"))
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Dim R = Rows(Grd).Single(Function(x) x.Cells("UCT_MD").Value & "" = "311901")
+            Assert.Equal("604901", R.Cells("UCT_DL").Value & "")
+            Assert.Equal(1500D, CDec(R.Cells("UCT_MD_Castka").Value))
+            Assert.Equal("Tržby test", R.Cells("NazevDL").Value & "")
+            Assert.Equal("Faktura test", R.Cells("PopisPolozky").Value & "")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_DENIK_SUMY_EntriesOfOneDayAndAccountsAreSummedIntoOneRow()
+        Using F = Open(New FrmDenikUcetnichOperaci_sumy)
+            WithDialog(Sub() ClickTool(F, "Nová"), Zapis(Now.Date, "311901", "604901", 1000D, "Faktura 1"))
+            WithDialog(Sub() ClickTool(F, "Nová"), Zapis(Now.Date, "311901", "604901", 500D, "Faktura 2"))
+            WithDialog(Sub() ClickTool(F, "Nová"), Zapis(Now.Date, "604901", "311901", 200D, "Dobropis"))
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Dim R = Rows(Grd).Single(Function(x) x.Cells("UCT_MD").Value & "" = "311901")
+            Assert.Equal(1500D, CDec(R.Cells("UCT_MD_Castka").Value))
+            Assert.Equal(200D, CDec(Rows(Grd).Single(Function(x) x.Cells("UCT_MD").Value & "" = "604901").Cells("UCT_DL_Castka").Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_KONTROLADOKLADU_ADocumentsEntriesAndBalancesShowOnSelection()
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, ID_Kontakt) VALUES ('FV-UCTO-1', getdate(), -5); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("INSERT INTO UCTO_Denik (ID_Doklad, Datum, UCT_MD, UCT_MD_Raw, UCT_DL, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka, Castka, Text) VALUES " &
+                  "(@ID, getdate(), '000-000-311901-000', '311901', '000-000-604901-000', '604901', 800, 800, 800, N'Tržba'), " &
+                  "(@ID, getdate(), '000-000-311901-000', '311901', '000-000-604901-000', '604901', 200, 200, 200, N'Doprava')", Doklad)
+            Using F = Open(New FrmKontrolaUctovani)
+                Dim Seznam = Find(Of Core.Seznam_Doklady)(F, "Seznam_Doklady1")
+                Rows(Seznam.Grd).Single(Function(x) CInt(x.Cells("ID").Value) = Doklad).Selected = True
+                Application.DoEvents()
+                Dim Likvidace = Find(Of Core.NETCore.Accounting.GUI.Ucto_Denik_Likvidace)(F, "Ucto_Denik_Likvidace1")
+                Assert.Equal({"Doprava", "Tržba"}, Rows(Likvidace.Grd).Select(Function(x) x.Cells("Text").Value & "").OrderBy(Function(x) x).ToArray())
+                Dim Zustatky = Find(Of Core.NETCore.Accounting.GUI.Ucto_Denik_Zustatky)(F, "Ucto_Denik_Zustatky1")
+                Assert.Equal(1000D, CDec(Rows(Zustatky.Grd).Single(Function(x) x.Cells("Ucet").Value & "" = "311901").Cells("Zustatek").Value))
+                Assert.Equal(-1000D, CDec(Rows(Zustatky.Grd).Single(Function(x) x.Cells("Ucet").Value & "" = "604901").Cells("Zustatek").Value))
+            End Using
+        Finally
+            Value("DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_NASTROJE_RepostingAPeriodsReceivedDocumentsRefreshesTheirEntries()
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, ID_TypDokladu, ID_DruhDokladu, UCT_Mesic, UCT_Rok) VALUES ('FP-UCTO-1', '20260305', 1, 1, 3, 2026); SELECT SCOPE_IDENTITY()"))
+        Try
+            ' The entry's bare account numbers and date are stale; the locked one stays as it is.
+            Value("INSERT INTO UCTO_Denik (ID_Doklad, Datum, UCT_MD, UCT_MD_Raw, UCT_DL, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka, Text) VALUES " &
+                  "(@ID, '20260301', '000-000-311901-000', '311000', '000-000-604901-000', '604000', 100, 100, N'Otevřený'), " &
+                  "(@ID, '20260301', '000-000-311901-000', '311000', '000-000-604901-000', '604000', 100, 100, N'Uzamčený')", Doklad)
+            Value("UPDATE UCTO_Denik SET Uzamceno=1 WHERE ID_Doklad=@ID AND Text=N'Uzamčený'", Doklad)
+            Using F = Open(New frmNastroje)
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboRok").Value = 2026
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboMesic").Value = 3
+                Find(Of Ixleza.Controls.IStandardCheckBox)(F, "chkPrijateDoklady").Checked = True
+                Find(Of Ixleza.Controls.IStandardButton)(F, "BtnStart").PerformClick()
+                Application.DoEvents()
+            End Using
+            Assert.Equal("311901|604901|05.03.2026", Value("SELECT UCT_MD_Raw + '|' + UCT_DL_Raw + '|' + convert(varchar(10), Datum, 104) FROM UCTO_Denik WHERE ID_Doklad=@ID AND Text=N'Otevřený'", Doklad))
+            Assert.Equal("311000|01.03.2026", Value("SELECT UCT_MD_Raw + '|' + convert(varchar(10), Datum, 104) FROM UCTO_Denik WHERE ID_Doklad=@ID AND Text=N'Uzamčený'", Doklad))
+        Finally
+            Value("DELETE FROM UCTO_Denik WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+        End Try
+    End Sub
+    ''' <summary>A receipt (ID_Typ 1) or an issue (2) of today with one line of 4 pieces at 25.</summary>
+    Private Shared Function Pohyb(Typ As Integer, Cislo As String) As Integer
+        Dim ID = CInt(Value("INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, Cislo, Dodavatel_Text) VALUES (" & Typ & ", getdate(), '" & Cislo & "', N'Velkoobchod'); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO DOKLADY_Polozky (ID_Prijemka, Mnozstvi_Prijem, Mnozstvi_Vydej, Cena_MJ_Nakupni, UCT_Ucet_PV_MD, UCT_Ucet_PV_DL, UCT_PV_IDDenik) " &
+              "VALUES (@ID, 4, 4, 25, '000-000-132000-000', '000-000-321000-000', '15')", ID)
+        Return ID
+    End Function
+
+    <Fact>
+    Public Sub PRIRUSTKY_SKLAD_UBYTKY_SKLAD_ListTheLinesOfReceiptsAndIssues()
+        Dim Prijem = Pohyb(1, "PR-UCTO-1"), Vydej = Pohyb(2, "VY-UCTO-1")
+        Try
+            Using F = Open(New Seznam_Sklad_Prijmy)
+                Find(Of Ixleza.Controls.IStandardButton)(F, "BtnFind").PerformClick()
+                Application.DoEvents()
+                Dim R = Rows(Find(Of UltraGrid)(F, "Grd")).Single(Function(x) x.Cells("Cislo").Value & "" = "PR-UCTO-1")
+                Assert.Equal(100.0, CDbl(R.Cells("Cena_Celkem").Value))
+                Assert.Equal("132000", R.Cells("UCT_MD").Value & "")
+                Assert.Equal("ANO", R.Cells("Zauctovano").Value & "")
+                Assert.DoesNotContain(Rows(Find(Of UltraGrid)(F, "Grd")), Function(x) x.Cells("Cislo").Value & "" = "VY-UCTO-1")
+            End Using
+            Using F = Open(New Seznam_Sklad_Vydeje)
+                Find(Of Ixleza.Controls.IStandardButton)(F, "BtnSearch").PerformClick()
+                Application.DoEvents()
+                Dim R = Rows(Find(Of UltraGrid)(F, "Grd")).Single(Function(x) x.Cells("Cislo").Value & "" = "VY-UCTO-1")
+                Assert.Equal(100.0, CDbl(R.Cells("Cena_Celkem").Value))
+                Assert.Equal("321000", R.Cells("UCT_DL").Value & "")
+            End Using
+        Finally
+            Value("DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka IN (" & Prijem & ", " & Vydej & "); DELETE FROM DOKLADY_Prijemky WHERE ID IN (" & Prijem & ", " & Vydej & ")")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Intrastat_AReportCreatedForAMonthIsListedWithItsItemsAndDeleted()
+        Try
+            Using F = Open(New FLIntrastat)
+                Dim Created As Boolean = False
+                Using Tick As New Timer With {.Interval = 100}
+                    AddHandler Tick.Tick, Sub()
+                                              Dim Dlg = Application.OpenForms.OfType(Of FDIntrastatReportCreate).FirstOrDefault()
+                                              If Dlg Is Nothing OrElse Not Dlg.Visible OrElse Created Then Return
+                                              Created = True
+                                              Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cboRok").Value = 2025
+                                              Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cboMesic").Value = 11
+                                              Dlg.DialogResult = DialogResult.OK
+                                          End Sub
+                    Tick.Start()
+                    ClickTool(F, "Nový")
+                    Tick.Stop()
+                End Using
+                Dim ID = CInt(Value("SELECT ID FROM INTRASTAT_Report WHERE Rok=2025 AND Mesic=11 AND IDTyp=1"))
+                Value("INSERT INTO INTRASTAT_Report_Items (IDReport, ProductWeight, TotalValue) VALUES (@ID, 2.5, 1000), (@ID, 1.5, 500)", ID)
+                ClickTool(F, "Aktualizovat")
+                Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+                Dim R = Rows(Grd).Single(Function(x) CInt(x.Cells("ID").Value) = ID)
+                Assert.Equal(2, CInt(R.Cells("PocetPolozek").Value))
+                Assert.Equal(4.0, CDbl(R.Cells("CelkovaVaha").Value))
+                Assert.Equal("Dovoz", R.Cells("TypHlaseni").Value & "")
+                Grd.Selected.Rows.Clear()
+                R.Selected = True
+                Application.DoEvents()
+                Confirm(Sub() ClickTool(F, "Odstranit"))
+                Assert.Equal(0, CInt(Value("SELECT count(*) FROM INTRASTAT_Report_Items WHERE IDReport=@ID", ID)))
+                Assert.DoesNotContain(Rows(Grd), Function(x) CInt(x.Cells("ID").Value) = ID)
+            End Using
+        Finally
+            Value("DELETE FROM INTRASTAT_Report_Items WHERE IDReport IN (SELECT ID FROM INTRASTAT_Report WHERE Rok=2025); DELETE FROM INTRASTAT_Report WHERE Rok=2025")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_INVENTARIZACE_ListsTheDocumentsLeavingABalanceOnTheAccount()
+        Value("UPDATE UCTO_Predkontace SET Inventarizovat=1 WHERE Cislo='311901'")
+        Dim Report As Integer
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("INSERT INTO PRINT_Report (ID_Skupina, Nazev, Report) VALUES (64, N'Inventarizace', @R); SELECT SCOPE_IDENTITY()", cn)
+            cm.Parameters.AddWithValue("@R", Text.Encoding.UTF8.GetBytes("<Report Title=""Inventarizace""><Table Name=""UCTO_Inventarizace_Polozky"" /></Report>"))
+            Report = CInt(cm.ExecuteScalar())
+        End Using
+        Dim Zaplacena = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum) VALUES ('FV-INV-1', getdate()); SELECT SCOPE_IDENTITY()"))
+        Dim Otevrena = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum) VALUES ('FV-INV-2', getdate()); SELECT SCOPE_IDENTITY()"))
+        Try
+            ' The first invoice is paid in full (its balance is 0), the second one in part.
+            Value("INSERT INTO UCTO_Denik (ID_Doklad, Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka) VALUES " &
+                  "(" & Zaplacena & ", getdate(), '311901', '604901', 1000, 1000), (" & Zaplacena & ", getdate(), '221000', '311901', 1000, 1000), " &
+                  "(" & Otevrena & ", getdate(), '311901', '604901', 700, 700), (" & Otevrena & ", getdate(), '221000', '311901', 200, 200)")
+            Using F = Open(New AddInventarizace(Now.Year, "000000"))
+                Dim Ucet = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboUcet")
+                Ucet.Value = "311901"
+                ' This machine has no printer installed; the preview names one.
+                Dim Tiskarna = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboTiskarna")
+                Tiskarna.Items.Add("Tiskárna", "Tiskárna")
+                Tiskarna.SelectedIndex = 0
+                ' The print button is a label; the user's click raises its Click.
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(F, "btnPrint"), {EventArgs.Empty})
+                Application.DoEvents()
+                Assert.Equal("FV-INV-2|700.00|200.00|500.00", Value("SELECT CisloDokladu + '|' + convert(varchar(20), CastkaMD) + '|' + convert(varchar(20), CastkaDL) + '|' + convert(varchar(20), Castka) FROM UCTO_Inventarizace_Polozky"))
+                Assert.Equal(1, CInt(Value("SELECT count(*) FROM UCTO_Inventarizace_Polozky")))
+                Assert.Equal("311901", Value("SELECT Ucet FROM UCTO_Inventarizace"))
+            End Using
+            For Each Nahled In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
+                Nahled.Close()
+            Next
+        Finally
+            Value("DELETE FROM UCTO_Denik WHERE ID_Doklad IN (" & Zaplacena & ", " & Otevrena & "); DELETE FROM DOKLADY WHERE ID IN (" & Zaplacena & ", " & Otevrena & "); DELETE FROM PRINT_Report WHERE ID=" & Report)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DPH_PREHLED_PLNENI_ListsThisMonthsVatEntriesWithThePartner()
+        Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC) VALUES (N'Plátce DPH test', 'CZ12345678'); SELECT SCOPE_IDENTITY()"))
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, ID_Kontakt) VALUES ('FV-DPH-1', getdate(), @ID); SELECT SCOPE_IDENTITY()", Partner))
+        Try
+            Value("INSERT INTO UCTO_DPH (ID_Doklad, Datum, Zaklad, Dan, ID_Typ) VALUES (@ID, getdate(), 1000, 210, 1), (@ID, dateadd(month, -13, getdate()), 50, 10, 1)", Doklad)
+            Using F = Open(New FrmPrehledPlneniDPH)
+                Dim R = Rows(Find(Of UltraGrid)(F, "GrdItems")).Single(Function(x) x.Cells("Cislo_Dokladu").Value & "" = "FV-DPH-1")
+                Assert.Equal("Plátce DPH test", R.Cells("Nazev_Firmy").Value & "")
+                Assert.Equal("CZ12345678", R.Cells("DIC").Value & "")
+                Assert.Equal(210D, CDec(R.Cells("Dan").Value))
+            End Using
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+        End Try
+    End Sub
+End Class
