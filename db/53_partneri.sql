@@ -439,3 +439,55 @@ GO
 -- A product card's price lock (Produkt.Price_LockedCen; price imports skip locked cards).
 ALTER TABLE SKLAD_Produkty ADD Price_Locked int NULL
 GO
+
+-- Price-list imports: the rows of one import session (Core.NETCore.Import.DifferencialDatabase).
+CREATE TABLE IMPORT_DiffDatabase (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDSession int NULL,
+    Skupina nvarchar(255) NULL,
+    Vyrobce nvarchar(255) NULL,
+    IDProdukt int NULL,
+    Cena float NULL,
+    Kod nvarchar(100) NULL,
+    Overeno int NULL,
+    Znacka nvarchar(100) NULL,
+    Nazev nvarchar(255) NULL,
+    EAN nvarchar(100) NULL,
+    Rovnocennost int NULL,
+    Prefix nvarchar(50) NULL,
+    MinMnozstvi float NULL
+)
+GO
+
+-- Products' selling prices per price level (0: counter price) and price area.
+CREATE TABLE SKLAD_Produkty_Ceny (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Produkt int NULL,
+    ID_Hladina int NULL,
+    ID_Area int NULL,
+    Cena_Prodejni float NULL,
+    Rabat_Procenta float NULL
+)
+GO
+
+-- Daily snapshots of suppliers' purchase prices (TI_SupplierPriceStatistics).
+CREATE TABLE SKLAD_Produkty_BuyPriceArchivation (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDSupplier int NULL,
+    IDProduct int NULL,
+    Price float NULL,
+    [Day] int NULL,
+    [Month] int NULL,
+    [Year] int NULL
+)
+GO
+
+-- SMS messages waiting for the SMS gate (Communication.SMS.UI).
+CREATE TABLE SMS_Fronta (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDKontakt int NULL,
+    Cislo nvarchar(50) NULL,
+    Text nvarchar(500) NULL,
+    Datum datetime NULL
+)
+GO

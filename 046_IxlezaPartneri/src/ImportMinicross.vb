@@ -305,13 +305,13 @@ Public Class ImportMinicross
             SetProgress(MaxProgressValue, 7, "Vytváření převodníku dodavatele: " & cboDodavatel.Text & "...")
             ' Create runs before Update, both on the same session's staging rows. A failure in one
             ' is only logged, and the next step still runs.
-            result = Import.Minicross.CreateByImportDifferentialDatabase(IDImportSession, cboDodavatel.SelectedItem.DataValue, chkOverene.Checked)
+            result = Core.NETCore.Import.Minicross.CreateByImportDifferentialDatabase(IDImportSession, cboDodavatel.SelectedItem.DataValue, chkOverene.Checked)
             txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " : Doplnění převodníku dodavatele : " & IIf(result.OK, "...OK (" & result.RowsAffected & " záznamů)", "Chyba: " & result.ErrText) & vbNewLine)
             Application.DoEvents()
 
             'Aktualizace převodníku dodavatele
             SetProgress(MaxProgressValue, 8, "Aktualizace převodníku dodavatele: " & cboDodavatel.Text & "...")
-            result = Import.Minicross.UpdateByImportDifferentialDatabase(IDImportSession, cboDodavatel.SelectedItem.DataValue, chkOverene.Checked)
+            result = Core.NETCore.Import.Minicross.UpdateByImportDifferentialDatabase(IDImportSession, cboDodavatel.SelectedItem.DataValue, chkOverene.Checked)
             txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " : Aktualizace převodníku dodavatele : " & IIf(result.OK, "...OK (" & result.RowsAffected & " záznamů)", "Chyba: " & result.ErrText) & vbNewLine)
             Application.DoEvents()
             txtResults.AppendText("---------------------------------------------------------------------" & vbNewLine)
@@ -466,7 +466,7 @@ xxx:
         Try
             If e.Button.Key = "Find" Then
                 Dim ID As Integer
-                ID = Produkty.UI.GetNew.VyberDodavatele("")
+                ID = Core.NETCore.Produkty.UI.GetNew.VyberDodavatele("")
                 ' A result of zero or less means the search was cancelled, so the current list
                 ' stays as it is.
                 If ID <= 0 Then Exit Sub

@@ -139,7 +139,7 @@ Public Class Karta_Provoz : Inherits Ixleza.Controls.IForm
         ' A missing or non-numeric Tag gives 0 here, so the card cannot be saved until a country
         ' is picked.
         If Val(TxtStat.Tag & "") < 1 Then
-            Core.Ixleza.Message(653, "Musíte vyplnit země."
+            Ixleza.Controls.UI.MsgboxTranslated("Musíte vyplnit země."
                                 )
             Return False
         End If

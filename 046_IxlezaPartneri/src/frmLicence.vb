@@ -48,17 +48,17 @@ Public Class frmLicence
                 ' leaves it unchecked.
                 chkAutoPrint.Checked = IIf(Val(reader("LIC_AutoPrint") & "") = 1, True, False)
                 txtVPStanice.Text = Trim(reader("LIC_AutoPrintStation") & "")
-                Core.Printing.UI.GetList_AvailableDocs(PrintDocTypes.SimpleList, cboPrintReport1, Val(reader("LIC_AutoPrintIDReport1") & ""), True, False)
+                Core.Printing.UI.GetList_AvailableDocs(Core.Printing.Enums.PrintDocTypes.SimpleList, cboPrintReport1, Val(reader("LIC_AutoPrintIDReport1") & ""), True, False)
                 ' A stored value of 0, empty or negative falls back to 1, which is also the
                 ' editor's MinValue.
                 nmKopie1.Value = IIf(Val(reader("LIC_AutoPrintCopies1") & "") > 0, Val(reader("LIC_AutoPrintCopies1") & ""), 1)
 
-                Core.Printing.UI.GetList_AvailableDocs(PrintDocTypes.SimpleList, cboPrintReport2, Val(reader("LIC_AutoPrintIDReport2") & ""), True, False)
+                Core.Printing.UI.GetList_AvailableDocs(Core.Printing.Enums.PrintDocTypes.SimpleList, cboPrintReport2, Val(reader("LIC_AutoPrintIDReport2") & ""), True, False)
                 nmKopie2.Value = IIf(Val(reader("LIC_AutoPrintCopies2") & "") > 0, Val(reader("LIC_AutoPrintCopies2") & ""), 1)
 
                 chkSendEmail.Checked = IIf(Val(reader("LIC_AutoSendEmail") & "") = 1, True, False)
 
-                Core.Printing.UI.GetList_AvailableDocs(PrintDocTypes.SimpleList, cboEmailReport, Val(reader("LIC_AutoSendEmailIDReport") & ""), True, False)
+                Core.Printing.UI.GetList_AvailableDocs(Core.Printing.Enums.PrintDocTypes.SimpleList, cboEmailReport, Val(reader("LIC_AutoSendEmailIDReport") & ""), True, False)
 
                 txtEmailAddress.Text = Trim(reader("LIC_AutoSendEmailAddr") & "")
                 txtEmailSubject.Text = Trim(reader("LIC_AutoSendEmailSubject") & "")
@@ -130,8 +130,8 @@ Public Class frmLicence
             command.CommandText = "UPDATE" & _
                                   "		GLOBAL_Tasks SET" & _
                                   "				Popis=@Popis, " & _
-                                  "					ID_Ukol=" & enums_TypyUkol.tUkol_Nezarazen & ", " & _
-                                  "					IDTaskType=" & enums_TypyUkolu.tt_Licence & ", " & _
+                                  "					ID_Ukol=" & Core.enums_TypyUkol.tUkol_Nezarazen & ", " & _
+                                  "					IDTaskType=" & Core.enums_TypyUkolu.tt_Licence & ", " & _
                                   "					LIC_IDPartner=" & iIDPartner & ", " & _
                                   "					LIC_IDMena=" & cboMena.SelectedItem.DataValue & ", " & _
                                   "					LIC_AutoPrint=" & IIf(chkAutoPrint.Checked, 1, 0) & ", " & _

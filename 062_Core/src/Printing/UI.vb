@@ -175,5 +175,10 @@ Public Module UI
         Return PrintDialog(ID_Skupina, ID, Titulek, Owner, IDPartner)
     End Function
 
+    ''' <summary>Tiskovy dialog zaznamu ID (jako PrintDialog); Modal: modalne nad Owner.</summary>
+    Public Function PrintDialogFiscalPrint(ByVal ID_Skupina As Integer, ByVal ID As String, ByVal Titulek As String, ByVal Owner As Form, ByVal IDPartner As Integer, ByVal Modal As Boolean) As Boolean
+        Return PrintDialog(ID_Skupina, ID, Titulek, Owner, IDPartner)
+    End Function
+
 End Module
 End Namespace

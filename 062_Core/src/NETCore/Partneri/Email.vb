@@ -69,5 +69,22 @@ Public Class Email
         End Try
         Return L
     End Function
+    ''' <summary>
+    ''' Doplni emailove adresy partnera (ostatni emaily ze seznamu kontaktu) do prazdnych prijemcu
+    ''' posilani dokladu (SYSTEM_KONTAKTY_Emailing VD_/DL_EmailRecipients).
+    ''' </summary>
+    Public Shared Sub UpdatePartnerEmailContacts(ByVal IDPartner As Integer)
+        Dim Adresy As String = String.Join(";", GetPartnerOthersEmails(IDPartner).Keys)
+        If Adresy = "" Then Exit Sub
+        Dim cm As New SqlCommand("UPDATE SYSTEM_KONTAKTY_Emailing SET VD_EmailRecipients=CASE WHEN isnull(VD_EmailRecipients,'')='' THEN @A ELSE VD_EmailRecipients END, " &
+                                 "DL_EmailRecipients=CASE WHEN isnull(DL_EmailRecipients,'')='' THEN @A ELSE DL_EmailRecipients END WHERE IDKontakt=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@A", Adresy)
+            cm.Parameters.AddWithValue("@ID", IDPartner)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
 End Class
 End Namespace

@@ -28,5 +28,35 @@ Public Class Produkt
             Database.Close(cm)
         End Try
     End Function
+    ''' <summary>Vybrane produkty skupin (jeden na skupinu), pro dotaz na ceny.</summary>
+    Public Class PriorizedProducts
+        Inherits List(Of Integer)
+        Public ReadOnly Property ToCollection As Collection
+            Get
+                Dim c As New Collection
+                For Each i In Me
+                    c.Add(i)
+                Next
+                Return c
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>Ke kazde skupine produkt s nejvetsi zasobou na skladu IDSklad, jinak prvni produkt skupiny.</summary>
+    Public Shared Function GetPriorizedProducts2(ByVal IDSkupiny As List(Of Integer), ByVal IDSklad As Integer) As PriorizedProducts
+        Dim r As New PriorizedProducts
+        For Each G In IDSkupiny
+            Dim cm As New SqlCommand("SELECT TOP 1 P.ID FROM SKLAD_Produkty P LEFT JOIN SKLAD_Karty K ON K.ID_Produkt=P.ID AND K.ID_Sklad=@S WHERE P.ID_Parent=@G ORDER BY isnull(K.MJ_FIFO,0) DESC, P.ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@S", IDSklad)
+                cm.Parameters.AddWithValue("@G", G)
+                Dim v = cm.ExecuteScalar
+                If v IsNot Nothing AndAlso Not IsDBNull(v) Then r.Add(CInt(v))
+            Finally
+                Database.Close(cm)
+            End Try
+        Next
+        Return r
+    End Function
 End Class
 End Namespace

@@ -25,6 +25,26 @@ Public Class Cenik
         Provest("UPDATE SKLAD_Produkty SET Price_PevnaNakupni=NULL WHERE ID_Dodavatel=@ID", IDDodavatel)
     End Sub
 
+    ''' <summary>
+    ''' Prepocita pevne nakupni ceny produktu dodavatele (SKLAD_Produkty.Price_PevnaNakupni) z jeho
+    ''' ceniku pres minicross: cena * Kurz, navysena o Procenta. Zamcene produkty jen s PrepsatZamcene.
+    ''' </summary>
+    Public Shared Sub PrepocetProduktu(ByVal IDDodavatel As Integer, ByVal Kurz As Double, ByVal PrepsatZamcene As Boolean, ByVal JenNove As Boolean, ByVal PrepsatSkladem As Boolean, ByVal Procenta As Double)
+        Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET Price_PevnaNakupni=(SELECT MIN(C.Cena) FROM SYSTEM_Kontakty_Cenik C JOIN SYSTEM_Kontakty_Cross X ON X.ID_Kontakt=C.ID_Kontakt AND X.Cizi_Kod=C.Cizi_Kod " &
+                                 "WHERE C.ID_Kontakt=@ID AND X.ID_Produkt=SKLAD_Produkty.ID)*@K*(1+@P/100) " &
+                                 "WHERE EXISTS (SELECT 1 FROM SYSTEM_Kontakty_Cenik C JOIN SYSTEM_Kontakty_Cross X ON X.ID_Kontakt=C.ID_Kontakt AND X.Cizi_Kod=C.Cizi_Kod WHERE C.ID_Kontakt=@ID AND X.ID_Produkt=SKLAD_Produkty.ID) " &
+                                 "AND (@Z=1 OR isnull(Price_Locked,0)<>1)", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDDodavatel)
+            cm.Parameters.AddWithValue("@K", If(Kurz = 0, 1, Kurz))
+            cm.Parameters.AddWithValue("@P", Procenta)
+            cm.Parameters.AddWithValue("@Z", If(PrepsatZamcene, 1, 0))
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
 End Class
 
 Public Class CenikEP
