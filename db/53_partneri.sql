@@ -491,3 +491,130 @@ CREATE TABLE SMS_Fronta (
     Datum datetime NULL
 )
 GO
+
+-- Partner card (Karta_Sidlo) and the partner list (frmPartneri, KONTAKTY_SEZNAM_ALL).
+ALTER TABLE SYSTEM_Kontakty ADD
+    DIC_2 nvarchar(15) NULL,
+    Doprava_Ostatni_Val int NULL,
+    EshopEmails nvarchar(500) NULL,
+    EshopZak_Heslo nvarchar(100) NULL,
+    EshopZak_Login nvarchar(100) NULL,
+    Folders_IDs nvarchar(500) NULL,
+    FormaOrganizace int NULL,
+    Fyzicka_Pomlcka nvarchar(50) NULL,
+    JeKonkurence int NULL,
+    JeOdberatel int NULL,
+    OtherEmails nvarchar(500) NULL,
+    PevnyKurz int NULL,
+    PevnyKurzHodnota float NULL,
+    VychoziFormaUhrady int NULL,
+    JeDodavatel_IndivObjednavky int NULL,
+    Objednavky_Skupina nvarchar(10) NULL,
+    Orders_StoreBO int NULL,
+    Poznamka_2 nvarchar(500) NULL,
+    SpisovaZnackaText nvarchar(200) NULL
+GO
+
+ALTER TABLE SYSTEM_Kontakty_Vystrahy ADD Dulezitost int NULL
+GO
+
+CREATE TABLE DOKLADY_CIS_FormyUhrady (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_CustomInfo (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    Osloveni nvarchar(100) NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_Settings (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDPartner int NULL,
+    IDStredisko int NULL,
+    BonusPointsType int NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_settingsOrder (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDPartner int NULL,
+    ActiveRule int NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_Slevy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Zakaznik int NULL,
+    ID_Hladina int NULL
+)
+GO
+
+CREATE TABLE a_Ciselnik_AnoNe (
+    ID int PRIMARY KEY,
+    Val_1 nvarchar(10) NULL
+)
+GO
+
+-- A partner's CRM folders (Synaptic_Kontakty_Slozky).
+CREATE TABLE SYSTEM_KONTAKTY_CRM_FolderConnection (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDPartner int NULL,
+    IDCRMFolder int NULL
+)
+GO
+
+-- A partner's bank accounts (BankovniUcty, BankovniUcty_edit).
+CREATE TABLE SYSTEM_Kontakty_CislaUctu (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    KontaktID int NULL,
+    CisloUctu_Predcisli nvarchar(10) NULL,
+    CisloUctu_Text nvarchar(30) NULL,
+    CisloUctu float NULL,
+    CisloUctu_KodBanky nvarchar(10) NULL,
+    BankaID int NULL,
+    Banka_Text nvarchar(100) NULL,
+    Swift nvarchar(20) NULL,
+    IBAN nvarchar(50) NULL,
+    ID_Mena int NULL,
+    Poznamka nvarchar(255) NULL,
+    TypUctu int NULL,
+    Je_Hlavni int NULL,
+    Je_Overeny int NULL,
+    Je_Podepsany int NULL
+)
+GO
+
+CREATE VIEW v_KONTAKTY_Bankucet AS
+SELECT U.ID, U.Je_Hlavni, U.Je_Overeny, U.Je_Podepsany, U.KontaktID AS ID_Kontakt, U.Banka_Text AS Banka,
+       U.Je_Hlavni AS Hlavni, U.Je_Overeny AS Overeny, U.Je_Podepsany AS Podepsany,
+       isnull(U.CisloUctu_Predcisli + '-', '') + isnull(U.CisloUctu_Text, '') + '/' + isnull(U.CisloUctu_KodBanky, '') AS Ucet,
+       M.Val_1 AS Mena, U.Poznamka
+FROM SYSTEM_Kontakty_CislaUctu U LEFT JOIN a_Ciselnik M ON M.ID = U.ID_Mena
+GO
+
+CREATE VIEW v_KONTAKTY_Hlavnibankucet AS
+SELECT ID_Kontakt, Ucet, Mena FROM v_KONTAKTY_Bankucet WHERE isnull(Je_Hlavni, 0) = 1
+GO
+
+-- CRM folders that partners are sorted into (Synaptic_Kontakty_Slozky).
+CREATE TABLE SYSTEM_KONTAKTY_Slozky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Parent int NULL,
+    ID_Stredisko int NULL,
+    Nazev nvarchar(255) NULL,
+    Deleted int NULL
+)
+GO
+
+-- PostgreSQL
+-- fn_CustomerCRMFolders(@IDPartner): the names of the partner's CRM folders, comma separated.
+create or replace function dbo.fn_customercrmfolders(idpartner integer) returns text
+language sql as $$
+    select string_agg(s.nazev, ', ' order by s.nazev)
+    from dbo.system_kontakty_crm_folderconnection c join dbo.system_kontakty_slozky s on s.id = c.idcrmfolder
+    where c.idpartner = $1
+$$;

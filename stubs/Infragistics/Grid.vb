@@ -349,7 +349,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property ViewStyleBand As ViewStyleBand
         Public Property CaptionVisible As DefaultableBoolean
         Public Property CaptionAppearance As New Appearance
-        Public Property EmptyRowSettings As Object
+        Public Property EmptyRowSettings As New EmptyRowSettings
         Public Property LoadStyle As Integer
         Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType)
             Grid.AutoResizeColumns(If(includeHeader, DataGridViewAutoSizeColumnsMode.AllCells, DataGridViewAutoSizeColumnsMode.DisplayedCellsExceptHeader))
@@ -1451,6 +1451,18 @@ Namespace Infragistics.Win.UltraWinGrid
     ''' </summary>
     Public Class UltraGrid
         Inherits DataGridView
+        Implements ISupportInitialize
+
+        ' While the designer initializes the grid, its data source's columns may not be there yet:
+        ' the binding waits for EndInit.
+        Private _initializing As Boolean
+        Private Sub BeginInitGrid() Implements ISupportInitialize.BeginInit
+            _initializing = True
+        End Sub
+        Private Sub EndInitGrid() Implements ISupportInitialize.EndInit
+            _initializing = False
+            If MyBase.DataSource IsNot Nothing Then SetDataBinding(MyBase.DataSource, MyBase.DataMember)
+        End Sub
 
         Public Event InitializeLayout As EventHandler(Of InitializeLayoutEventArgs)
         Public Event InitializeRow As EventHandler(Of InitializeRowEventArgs)
@@ -1598,7 +1610,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _binding = False
             End Try
-            Bind()
+            If Not _initializing Then Bind()
         End Sub
         Public Sub SetDataBinding(dataSource As Object, dataMember As String, hideNewColumns As Boolean)
             SetDataBinding(dataSource, dataMember)
