@@ -200,7 +200,8 @@ CREATE TABLE SYSTEM_Kontakty_Osoby (
     TitulZa nvarchar(20) NULL,
     NPContactEmail nvarchar(100) NULL,
     NPSendEmail int NULL,
-    ID_Jazyk int NULL
+    ID_Jazyk int NULL,
+    ID_FunkceVykonna int NULL
 )
 GO
 

@@ -43,12 +43,6 @@ GO
 ALTER TABLE DOKLADY_Prijemky ADD ID_Mena_Cizi int NULL
 GO
 
-CREATE TABLE DOKLADY_CIS_FormyUhrady (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    FormaUhrady nvarchar(100) NULL
-)
-GO
-
 -- VAT of a document by rate.
 CREATE TABLE DOKLADY_DPH (
     ID int IDENTITY(1,1) PRIMARY KEY,

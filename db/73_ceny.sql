@@ -4,18 +4,6 @@
 -- Price levels (ID_Hladina, GLOBAL_CenoveHladiny) and price areas (regional price lists, ID_Area,
 -- GLOBAL_PriceAreas; -1/NULL is the base price list) are 53_partneri.sql's.
 
--- Selling prices of a product per price level and area (ID_Hladina 0: counter price, MOC).
-CREATE TABLE SKLAD_Produkty_Ceny (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Produkt int NULL,
-    ID_Hladina int NULL,
-    ID_Area int NULL,
-    Cena_Prodejni float NULL,
-    Rabat_Procenta float NULL,
-    Zmena_Datum datetime NULL
-)
-GO
-
 -- Discounts of a product per price level and area in a foreign currency (ID_Mena).
 CREATE TABLE SKLAD_Produkty_Ceny_Cizi (
     ID int IDENTITY(1,1) PRIMARY KEY,
@@ -25,23 +13,6 @@ CREATE TABLE SKLAD_Produkty_Ceny_Cizi (
     ID_Area int NULL,
     Cena_Prodejni float NULL,
     Rabat_Procenta float NULL
-)
-GO
-
--- A customer's (ID_Zakaznik) discounts and margins per supplier, price level and stock level.
-CREATE TABLE SYSTEM_Kontakty_Slevy (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Zakaznik int NULL,
-    ID_Dodavatel int NULL,
-    ID_Hladina int NULL,
-    ID_Skupina int NULL,
-    ID_Skupina_Typ int NULL,
-    Rabat_Procenta float NULL,
-    Rabat_Procenta_Min float NULL,
-    Rabat_Eshop float NULL,
-    Marze_Procenta float NULL,
-    Marze_Procenta_Min float NULL,
-    ValidTo datetime NULL
 )
 GO
 

@@ -1484,6 +1484,18 @@ Namespace Infragistics.Win.UltraWinGrid
     ''' </summary>
     Public Class UltraGrid
         Inherits DataGridView
+        Implements ISupportInitialize
+
+        ' While the designer initializes the grid, its data source's columns may not be there yet:
+        ' the binding waits for EndInit.
+        Private _initializing As Boolean
+        Private Sub BeginInitGrid() Implements ISupportInitialize.BeginInit
+            _initializing = True
+        End Sub
+        Private Sub EndInitGrid() Implements ISupportInitialize.EndInit
+            _initializing = False
+            If MyBase.DataSource IsNot Nothing Then SetDataBinding(MyBase.DataSource, MyBase.DataMember)
+        End Sub
 
         Public Event InitializeLayout As EventHandler(Of InitializeLayoutEventArgs)
         Public Event InitializeRow As EventHandler(Of InitializeRowEventArgs)
@@ -1636,7 +1648,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _binding = False
             End Try
-            Bind()
+            If Not _initializing Then Bind()
         End Sub
         Public Sub SetDataBinding(dataSource As Object, dataMember As String, hideNewColumns As Boolean)
             SetDataBinding(dataSource, dataMember)

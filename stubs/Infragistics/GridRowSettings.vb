@@ -1,5 +1,5 @@
 ' Stand-in for Infragistics.Win.UltraWinGrid's row settings: fixed rows (rows kept at the top of
-' the grid) and empty rows (filling the area below the last row),
+' the grid) (empty rows: GridEmptyRows.vb),
 ' written from what the project's files call. The settings are kept; rows stay in their data
 ' order and no empty rows are drawn.
 Namespace Infragistics.Win.UltraWinGrid
@@ -12,8 +12,4 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Enum FixedRowIndicator
         [Default] = 0 : None : Button
     End Enum
-    Public Class EmptyRowSettings
-        Public Property EmptyAreaAppearance As New Appearance
-        Public Property ShowEmptyRows As Boolean
-    End Class
 End Namespace

@@ -25,6 +25,7 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property Value As Object = DBNull.Value
         Public Property Appearance As New Appearance
         Public Property Tag As Object
+        Public Property AllowEdit As AllowCellEdit
         Public ReadOnly Property Column As UltraTreeNodeColumn
             Get
                 Dim t = Node.Control
@@ -83,28 +84,28 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property AllowCellSizing As LayoutSizing
     End Class
     Public Enum AllowAutoDragExpand
-        [Default] = 0 : ExpandOnDragHover : ExpandOnDragHoverWhenExpansionIndicatorVisible : Never
+        [Default] = 0 : ExpandOnDragHover : ExpandOnDragHoverWhenExpansionIndicatorVisible : Never : None
     End Enum
     Public Enum AllowCellEdit
         [Default] = 0 : Disabled : [ReadOnly] : AllowedIfNoDescendants : Full
     End Enum
     Public Enum AutoFitColumns
-        None = 0 : ResizeAllColumns : ExtendLastColumn
+        None = 0 : ResizeAllColumns : ExtendLastColumn : [Default]
     End Enum
     Public Enum ButtonDisplayStyle
-        [Default] = 0 : Always : OnMouseEnter : OnCellActivate : OnRowActivate
+        [Default] = 0 : Always : OnMouseEnter : OnCellActivate : OnRowActivate : Never
     End Enum
     Public Enum CellClickAction
-        [Default] = 0 : ActivateCell : EditCell : SelectNodeOnly
+        [Default] = 0 : ActivateCell : EditCell : SelectNodeOnly : EditCellAndSelectText
     End Enum
     Public Enum ColumnAutoSizeMode
-        [Default] = 0 : None : VisibleNodes : AllNodes : AllNodesWithDescendants
+        [Default] = 0 : None : VisibleNodes : AllNodes : AllNodesWithDescendants : VisibleRows
     End Enum
     Public Enum LayoutSizing
-        [Default] = 0 : None : Horizontal : Vertical : Both
+        [Default] = 0 : None : Horizontal : Vertical : Both : Resizable : Synchronized
     End Enum
     Public Enum ShowEditorButtons
-        [Default] = 0 : Always : ActiveAndHotTracked : ActiveNode : ForSelectedNode : ForSelectedNodeRegardlessOfFocus
+        [Default] = 0 : Always : ActiveAndHotTracked : ActiveNode : ForSelectedNode : ForSelectedNodeRegardlessOfFocus : ActiveAndMouseEnter : MouseEnterElement : Never
     End Enum
     Public Enum SortType
         [Default] = 0 : None : Ascending : Descending
