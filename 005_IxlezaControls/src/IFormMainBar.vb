@@ -883,6 +883,7 @@ Public Class IFormMainBar
         StartMonth = CurrentMonth
         CurrentYear = ThisYear
         Month = LastMonth
+        ThisMonth = CurrentMonth
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -5,6 +5,9 @@ Public Class NForm
         _none = 0
         _NextTabControl = 1
         _ConfirmDialog = 2
+        ' Jmena z designeru jinych verzi formulare.
+        Accept = _ConfirmDialog
+        Valid = _ConfirmDialog
     End Enum
 
 #Region "Local Variables"

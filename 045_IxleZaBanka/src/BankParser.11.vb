@@ -249,7 +249,7 @@ Partial Public Class BankParser
                         Vypis.IBAN = "PL" & aLine(22)
                         Vypis.UcetNazev = aLine(10)
                         Vypis.DatumPocatek = CDate(aLine(2))
-                        Vypis.Mena = Core.NETCore.WorldRegions.Currency.GetCurrencyByISO(aLine(29))
+                        Vypis.Mena = Core.NETCore.WorldRegions.Currency.Currency(Core.NETCore.WorldRegions.Currency.GetCurrencyByISO(aLine(29)))
                         isFirst = False
                     Else
                         aLine = tf.ReadFields

@@ -6,9 +6,14 @@ Imports Core.NETCore.WorldRegions.Currency
 Public Class Polozka
 
     Public Enum TypAviza
+        N = 0
         BezAviza = 1
         Telefonem = 2
         Dalnopisem = 3
+    End Enum
+
+    Public Enum TypTransakce
+        Prevod = 1
     End Enum
 
     Public Enum UcetniKod
@@ -17,6 +22,7 @@ Public Class Polozka
     End Enum
 
     Public Enum TypUveru
+        N = 0
         RC = 1
         IL = 2
         RF = 3

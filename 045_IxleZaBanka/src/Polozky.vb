@@ -62,7 +62,7 @@ Public Class Polozky
         End Get
     End Property
 
-    Default Public Property Polozka(ByVal Index As Integer) As Polozka
+    Default Public Property Item(ByVal Index As Integer) As Polozka
         Set(ByVal Value As Polozka)
             iPolozky(Index) = Value
         End Set

@@ -309,8 +309,8 @@ Public Class Synaptic_Banka_Zavazky
                 ' Both dates are reduced to the day so the time of day never affects the
                 ' comparison; a missing due date makes DateSerial fail and the row shows "Nelze
                 ' určit".
-                Pom = DateSerial(Year(Now), Month(Now), Day(Now))
-                Pom2 = DateSerial(Year(e.Row.Cells("Datum_Splatnost").Value), Month(e.Row.Cells("Datum_Splatnost").Value), Day(e.Row.Cells("Datum_Splatnost").Value))
+                Pom = DateSerial(Year(Now), Month(Now), DateAndTime.Day(Now))
+                Pom2 = DateSerial(Year(e.Row.Cells("Datum_Splatnost").Value), Month(e.Row.Cells("Datum_Splatnost").Value), DateAndTime.Day(e.Row.Cells("Datum_Splatnost").Value))
 
                 Select Case True
                     Case Pom2 = Pom

@@ -556,4 +556,9 @@ Public Class Translator
         Next
     End Sub
 
+    ''' <summary>Vyraz T-SQL Ano/Ne podle toho, zda vyraz Column je nenulovy, pojmenovany Alias.</summary>
+    Public Shared Function TSQLYesNo(ByVal Column As String, ByVal [Alias] As String) As String
+        Return "CASE WHEN " & Column & " <> 0 THEN N'Ano' ELSE N'Ne' END as " & [Alias]
+    End Function
+
 End Class

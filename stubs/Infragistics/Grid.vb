@@ -406,6 +406,7 @@ Namespace Infragistics.Win.UltraWinGrid
 #Region "Bands and columns"
     Public Class UltraGridBand
         Public Property AutoPreviewMaxLines As Integer
+        Public Property AutoPreviewIndentation As Integer
         Public Property AutoPreviewEnabled As Boolean
         Public Property AutoPreviewField As String = ""
         Public Property Indentation As Integer

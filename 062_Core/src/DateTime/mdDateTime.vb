@@ -29,5 +29,10 @@ Partial Public Module mdDateTime
         Return Nothing
     End Function
 
+    ''' <summary>True, kdyz text je datum (a cas) v jazyce aplikace.</summary>
+    Public Function IsDateTime(ByVal Text As String) As Boolean
+        Return IsDate(Text)
+    End Function
+
 End Module
 End Namespace

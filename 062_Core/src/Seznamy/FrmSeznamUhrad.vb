@@ -15,6 +15,13 @@ Public Class FrmSeznamUhrad
         Grid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "Castka", IxleZaGrid.SummaryField.SummaryFormat.Currency)
     End Sub
 
+    ''' <summary>Úhrady jednoho dokladu: hledá jeho číslo (Uhrada.UHRADY_Show), bez rozsahu dat.</summary>
+    Public Sub New(ByVal IDDoklad As Integer)
+        Me.New()
+        Caption.ViewDate = False
+        Caption.SearchText = Hodnota("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@P0", IDDoklad) & ""
+    End Sub
+
     Protected Overrides Function Dotaz() As String
         Return "SELECT DOKLADY_Uhrady.ID, DOKLADY_Uhrady.ID_Doklad, DOKLADY_Uhrady.Datum, DOKLADY_Uhrady.Castka, DOKLADY_Uhrady.Castka_Cizi, " &
                "DOKLADY.Cislo_Dokladu, V_KONTAKTY_NAZEV.Nazev AS Partner " &

@@ -44,5 +44,10 @@ Public Class UtilsNumeric
         Return Result
     End Function
 
+    ''' <summary>Cislo doplnene zleva nulami na Mist cislic (FormatLong(42, 4) = "0042").</summary>
+    Public Shared Function FormatLong(ByVal Cislo As Long, ByVal Mist As Integer) As String
+        Return Cislo.ToString(New String("0"c, Math.Max(Mist, 1)))
+    End Function
+
 End Class
 End Namespace

@@ -55,5 +55,17 @@ Public Class UtilsString
         If n < 20 Then Return s & Jednotky(n)
         Return s & Desitky(n \ 10) & Jednotky(n Mod 10)
     End Function
+
+    ''' <summary>
+    ''' Jen cislice textu ("123-456/0800" -> "1234560800"); s Desetinne zustavaji i desetinne
+    ''' carky a tecky. Nothing dava "".
+    ''' </summary>
+    Public Shared Function ExtractNumbers(ByVal Text As String, Optional ByVal Desetinne As Boolean = False) As String
+        Dim sb As New System.Text.StringBuilder
+        For Each c As Char In If(Text, "")
+            If Char.IsDigit(c) OrElse (Desetinne AndAlso (c = ","c OrElse c = "."c)) Then sb.Append(c)
+        Next
+        Return sb.ToString
+    End Function
 End Class
 End Namespace

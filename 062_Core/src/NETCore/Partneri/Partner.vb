@@ -86,5 +86,81 @@ Public Class Partner
         End Get
     End Property
 
+
+    ''' <summary>Bankovni ucet partnera (SYSTEM_Kontakty_CislaUctu).</summary>
+    Public Structure BankovniUcetPartnera
+        Public ID As Integer
+        Public IDKontakt As Integer
+        Public Ucet_Predcisli As String
+        Public Ucet_Cislo As String
+        Public KodBanky As String
+        Public IBAN As String
+        Public IDMena As Integer
+        Public JeHlavni As Boolean
+        Public JeOvereny As Boolean
+        Public JeUzamcen As Boolean
+    End Structure
+
+    ''' <summary>Ucet partnera podle ID uctu; neznamy ucet ma ID -1.</summary>
+    Public Shared Function BankovniUcetInfo(ByVal IDUcet As Integer) As BankovniUcetPartnera
+        Return UcetPartnera("SELECT * FROM SYSTEM_Kontakty_CislaUctu WHERE ID=@A", IDUcet, 0)
+    End Function
+
+    ''' <summary>
+    ''' Ucet partnera pro platby v dane mene, hlavni prvni; neni-li v te mene zadny, hlavni ucet
+    ''' partnera. ID -1, kdyz partner zadny ucet nema.
+    ''' </summary>
+    Public Shared Function BankovniUcet(ByVal IDKontakt As Integer, ByVal IDMena As Integer) As BankovniUcetPartnera
+        Return UcetPartnera("SELECT * FROM SYSTEM_Kontakty_CislaUctu WHERE KontaktID=@A ORDER BY CASE WHEN ID_Mena=@B THEN 0 ELSE 1 END, isnull(Je_Hlavni,0) DESC, ID", IDKontakt, IDMena)
+    End Function
+
+    Private Shared Function UcetPartnera(ByVal Sql As String, ByVal A As Integer, ByVal B As Integer) As BankovniUcetPartnera
+        Dim u As New BankovniUcetPartnera With {.ID = -1, .IDKontakt = -1, .Ucet_Predcisli = "", .Ucet_Cislo = "", .KodBanky = "", .IBAN = "", .IDMena = -1}
+        Dim dt As New DataTable
+        Using cn As SqlClient.SqlConnection = Database.Connection
+            Dim cm As New SqlClient.SqlCommand(Sql, cn)
+            cm.Parameters.AddWithValue("@A", A)
+            cm.Parameters.AddWithValue("@B", B)
+            dt.Load(cm.ExecuteReader)
+        End Using
+        If dt.Rows.Count = 0 Then Return u
+        Dim r As DataRow = dt.Rows(0)
+        u.ID = CInt(r("ID"))
+        u.IDKontakt = CInt(Val(r("KontaktID") & ""))
+        u.Ucet_Predcisli = Trim(r("CisloUctu_Predcisli") & "")
+        u.Ucet_Cislo = Trim(r("CisloUctu_Text") & "")
+        u.KodBanky = Trim(r("CisloUctu_KodBanky") & "")
+        u.IBAN = Trim(r("IBAN") & "")
+        u.IDMena = CInt(Val(r("ID_Mena") & ""))
+        u.JeHlavni = Val(r("Je_Hlavni") & "") = 1
+        u.JeOvereny = Val(r("Je_Overeny") & "") = 1
+        u.JeUzamcen = Val(r("Je_Podepsany") & "") = 1
+        Return u
+    End Function
+
+    ''' <summary>
+    ''' Partner, jehoz ucet (predcisli-cislo/kod banky, jen cislice) nebo IBAN odpovida textu podle
+    ''' metody hledani; -1, kdyz zadny.
+    ''' </summary>
+    Public Shared Function SearchByBankAccount(ByVal Ucet As String, ByVal Metoda As Core.Enums.MetodaHledani) As Integer
+        Dim Cisla As String = Utils.UtilsString.ExtractNumbers(Ucet)
+        If Cisla.Length = 0 Then Return -1
+        Dim Vzor As String
+        Select Case Metoda
+            Case Core.Enums.MetodaHledani.Zacina : Vzor = Cisla & "%"
+            Case Core.Enums.MetodaHledani.Konci : Vzor = "%" & Cisla
+            Case Core.Enums.MetodaHledani.Presne : Vzor = Cisla
+            Case Else : Vzor = "%" & Cisla & "%"
+        End Select
+        Using cn As SqlClient.SqlConnection = Database.Connection
+            Dim cm As New SqlClient.SqlCommand("SELECT TOP 1 KontaktID FROM SYSTEM_Kontakty_CislaUctu " &
+                "WHERE isnull(CisloUctu_Predcisli,'') + isnull(CisloUctu_Text,'') + isnull(CisloUctu_KodBanky,'') LIKE @V " &
+                "OR replace(isnull(IBAN,''),' ','') LIKE @V ORDER BY isnull(Je_Hlavni,0) DESC, ID", cn)
+            cm.Parameters.AddWithValue("@V", Vzor)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
+        End Using
+    End Function
 End Class
 End Namespace

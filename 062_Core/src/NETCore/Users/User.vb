@@ -224,6 +224,8 @@ Public Class User
     ''' <summary>Sekce, pro ktere role urcuje, ktere zaznamy uzivatel vidi.</summary>
     Public Enum RoleSectionFilter
         Prevody_mezi_sklady = 1
+        PrehledZavazky = 2
+        PrehledPohledavky = 3
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -233,6 +235,16 @@ Public Class User
         Omezene_jen_vlastni = 2
         Omezeni_vlastni_nebo_sklad = 3
         Zakazano = 4
+        ''' <summary>Prehledy zavazku a pohledavek: ridici vidi vse; oblastni reditel doklady svych
+        ''' partneru; vedouci strediska, spravce stredisek, poverena provozovna a pripojena strediska
+        ''' doklady svych stredisek. Nic (a ostatni volby) se ridi nastavenim vsech stredisek.</summary>
+        Nic = -1
+        Ridici = 5
+        OblastniReditel = 6
+        VedouciStrediska = 7
+        OvlastniSpravceStredisek = 8
+        PverenaProvozovna = 9
+        PripojenaStrediska = 10
     End Enum
 
     ''' <summary>Role uzivatele (UZIVATELE.ID_Role); -1, kdyz nema zadnou.</summary>

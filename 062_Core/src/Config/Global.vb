@@ -1,0 +1,42 @@
+Imports System.Data.SqlClient
+
+Namespace Config
+''' <summary>
+''' Globalni konfigurace dokladu (Z_SYSTEM_GLOBAL_SETTING): Documents.Output.O jsou volby
+''' vydanych dokladu a prehledu zavazku a pohledavek.
+''' </summary>
+Public Class [Global]
+    Public Class Documents
+        Public Class Output
+            Private Shared iO As New OutputOptions
+
+            Public Shared ReadOnly Property O As OutputOptions
+                Get
+                    Return iO
+                End Get
+            End Property
+        End Class
+    End Class
+
+    Public Class OutputOptions
+        ''' <summary>
+        ''' Od kdy prehledy zavazku, pohledavek a baliku pohledavek ukazuji doklady (datum v
+        ''' SET_ID 100045006); nenastavene je 1. 1. 2000.
+        ''' </summary>
+        Public ReadOnly Property DebtPackagesStartDate As Date
+            Get
+                Core.[Shared].Service.VerifySetID(100045006, "01.01.2000")
+                Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+                Try
+                    Cmd.Parameters.AddWithValue("@ID", 100045006)
+                    Dim v As String = Trim(Cmd.ExecuteScalar & "")
+                    If IsDate(v) Then Return CDate(v)
+                    Return New Date(2000, 1, 1)
+                Finally
+                    NETCore.Database.Close(Cmd)
+                End Try
+            End Get
+        End Property
+    End Class
+End Class
+End Namespace

@@ -1,0 +1,21 @@
+Imports System.Data.SqlClient
+
+Namespace NETCore.Doklady
+''' <summary>
+''' Urovne podpisu (uzamceni) dokladu: DOKLADY.Podpis_LEVELn = 1 znamena, ze doklad danou urovni
+''' prosel; LedgerRelease (uroven 6) je schvaleni k uhrade.
+''' </summary>
+Public Class LevelLock
+    Public Enum LevelLockLevels
+        LedgerRelease = 6
+    End Enum
+
+    Public Shared Function LockState(ByVal IDDoklad As Integer, ByVal Level As LevelLockLevels) As Boolean
+        Using cn As SqlConnection = Database.Connection
+            Dim cm As New SqlCommand("SELECT isnull(Podpis_LEVEL" & CInt(Level) & ",0) FROM DOKLADY WHERE ID=@ID", cn)
+            cm.Parameters.AddWithValue("@ID", IDDoklad)
+            Return Val(cm.ExecuteScalar & "") = 1
+        End Using
+    End Function
+End Class
+End Namespace

@@ -1,0 +1,112 @@
+Imports System.Data.SqlClient
+Imports Core.Setting.Structures
+
+Namespace Setting
+''' <summary>
+''' Nastaveni banky, pokladny a uhrad. BankovniUcet (ucet partnera ci firmy pro doklad) drzi
+''' Core.Shared.Setting.SettingForBankaPokladnaUhrady (038); tato trida ji dedi a pridava ucty firmy
+''' (GLOBAL_BankovniUcty), adresar bankovnich vypisu a kontroly pri tvorbe prikazu
+''' (Z_SYSTEM_GLOBAL_SETTING 100045001 az 100045005).
+''' </summary>
+Public Class SettingForBankaPokladnaUhrady
+    Inherits Core.[Shared].Setting.SettingForBankaPokladnaUhrady
+
+    ''' <summary>Platne ucty firmy (Je_Platny 1 nebo prazdne), hlavni prvni.</summary>
+    Public Shared ReadOnly Property BankovniUcty() As List(Of BankUcet)
+        Get
+            Dim Result As New List(Of BankUcet)
+            Dim dt As New DataTable
+            Using cn As SqlConnection = NETCore.Database.Connection
+                Dim cm As New SqlCommand("SELECT * FROM GLOBAL_BankovniUcty WHERE isnull(Je_Platny,1)=1 ORDER BY isnull(Je_Hlavni,0) DESC, ID", cn)
+                dt.Load(cm.ExecuteReader)
+            End Using
+            For Each r As DataRow In dt.Rows
+                Result.Add(Ucet(r))
+            Next
+            Return Result
+        End Get
+    End Property
+
+    ''' <summary>Ucet firmy podle ID; neznamy ucet ma ID -1 a prazdne texty.</summary>
+    Public Shared ReadOnly Property DetailBankovnihoUctu(ByVal ID As Integer) As BankUcet
+        Get
+            Dim dt As New DataTable
+            Using cn As SqlConnection = NETCore.Database.Connection
+                Dim cm As New SqlCommand("SELECT * FROM GLOBAL_BankovniUcty WHERE ID=@ID", cn)
+                cm.Parameters.AddWithValue("@ID", ID)
+                dt.Load(cm.ExecuteReader)
+            End Using
+            If dt.Rows.Count = 0 Then
+                Return New BankUcet With {.ID = -1, .IDMena = -1, .NazevBanky = "", .KodBanky = "", .Mena = "", .Ucet_Predcisli = "", .Ucet_Cislo = "", .Ucet_Kompletni = "", .num_IBAN = "", .num_Swift = "", .Popis = ""}
+            End If
+            Return Ucet(dt.Rows(0))
+        End Get
+    End Property
+
+    Private Shared Function Ucet(ByVal r As DataRow) As BankUcet
+        Dim u As New BankUcet
+        u.ID = CInt(r("ID"))
+        u.NazevBanky = Trim(r("Banka_Text") & "")
+        u.KodBanky = Trim(r("CisloUctu_KodBanky") & "")
+        u.Ucet_Predcisli = Trim(r("CisloUctu_Predcisli") & "")
+        u.Ucet_Cislo = Trim(r("CisloUctu_Text") & "")
+        If u.Ucet_Predcisli.Length > 0 Then
+            u.Ucet_Kompletni = u.Ucet_Predcisli & "-" & u.Ucet_Cislo & "/" & u.KodBanky
+        Else
+            u.Ucet_Kompletni = u.Ucet_Cislo & "/" & u.KodBanky
+        End If
+        u.IDMena = CInt(Val(r("ID_Mena") & ""))
+        u.Mena = NETCore.WorldRegions.Currency.Currency(u.IDMena).Zkratka
+        u.num_IBAN = Trim(r("IBAN") & "")
+        u.num_Swift = Trim(r("Swift") & "")
+        u.Popis = Trim(r("Popis") & "")
+        Return u
+    End Function
+
+    ''' <summary>Adresar, ve kterem import hleda soubory bankovnich vypisu.</summary>
+    Public Shared ReadOnly Property AdresarProBankovniVypisy() As String
+        Get
+            Return Value(100045001, "")
+        End Get
+    End Property
+
+    ''' <summary>Prikaz jen na hlavni, overeny a uzamceny ucet partnera.</summary>
+    Public Shared ReadOnly Property PrikazyKontrolovatOverenyUcet() As Boolean
+        Get
+            Return Val(Value(100045002, "0")) = 1
+        End Get
+    End Property
+
+    ''' <summary>Prikaz jen k dokladu schvalenemu k uhrade.</summary>
+    Public Shared ReadOnly Property PrikazyKontrolovatSchvaleniUhrady() As Boolean
+        Get
+            Return Val(Value(100045003, "0")) = 1
+        End Get
+    End Property
+
+    ''' <summary>Prikaz k dobropisu jen potvrzenemu zakaznikem.</summary>
+    Public Shared ReadOnly Property PrikazyKontrolovatPotvrzeniDobropisu() As Boolean
+        Get
+            Return Val(Value(100045004, "0")) = 1
+        End Get
+    End Property
+
+    ''' <summary>Prikaz k dobropisu jen kdyz jsou vsechny jeho doklady uhrazeny.</summary>
+    Public Shared ReadOnly Property PrikazyKontrolovatStavDokladuDobropisu() As Boolean
+        Get
+            Return Val(Value(100045005, "0")) = 1
+        End Get
+    End Property
+
+    Private Shared Function Value(ByVal SetID As Integer, ByVal DefaultValue As String) As String
+        Core.[Shared].Service.VerifySetID(SetID, DefaultValue)
+        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@ID", SetID)
+            Return Trim(Cmd.ExecuteScalar & "")
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
+End Class
+End Namespace
