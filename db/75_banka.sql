@@ -1,0 +1,268 @@
+-- 045 Banka: bank statements and their items, payment orders and their items, the firm's own bank
+-- accounts, partners' bank accounts, and what the liability and receivable lists read from
+-- documents (amounts in the foreign currency, payment state, payment approval) and their payments.
+
+-- The firm's own bank accounts (Core Setting.SettingForBankaPokladnaUhrady, InterniUcty).
+CREATE TABLE GLOBAL_BankovniUcty (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Provozovna int NULL,
+    ID_Stredisko int NULL,
+    ID_Mena int NULL,
+    Banka_Text nvarchar(100) NULL,
+    CisloUctu_Predcisli nvarchar(10) NULL,
+    CisloUctu_Text nvarchar(20) NULL,
+    CisloUctu_KodBanky nvarchar(10) NULL,
+    CisloUctu_System nvarchar(50) NULL,
+    Ucet nvarchar(50) NULL,
+    IBAN nvarchar(50) NULL,
+    Swift nvarchar(20) NULL,
+    BLZ nvarchar(20) NULL,
+    VolbaTisku int NULL,
+    Je_Hlavni int NULL,
+    Je_Platny int NULL,
+    Popis nvarchar(255) NULL
+)
+GO
+
+-- Partners' bank accounts (046's BankovniUcty_edit, Core Partner.BankovniUcet).
+CREATE TABLE SYSTEM_Kontakty_CislaUctu (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    KontaktID int NULL,
+    CisloUctu_Predcisli nvarchar(10) NULL,
+    CisloUctu_Text nvarchar(20) NULL,
+    CisloUctu float NULL,
+    CisloUctu_KodBanky nvarchar(10) NULL,
+    BankaID int NULL,
+    Banka_Text nvarchar(100) NULL,
+    Swift nvarchar(20) NULL,
+    IBAN nvarchar(50) NULL,
+    ID_Mena int NULL,
+    Poznamka nvarchar(255) NULL,
+    TypUctu int NULL,
+    Je_Hlavni int NULL,
+    Je_Overeny int NULL,
+    Je_Podepsany int NULL
+)
+GO
+
+-- A statement (Vypis.Save) and its items (Vypis.SavePolozka; FrmPlatba).
+CREATE TABLE BANKA_Vypisy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Soubor nvarchar(1500) NULL,
+    CisloUctu nvarchar(50) NULL,
+    NazevUctu nvarchar(50) NULL,
+    IBAN nvarchar(30) NULL,
+    Swift nvarchar(11) NULL,
+    ID_Mena int NULL,
+    Datum_Pocatek datetime NULL,
+    Datum_Konec datetime NULL,
+    Zustatek_Pocatek float NULL,
+    Zustatek_Konec float NULL,
+    Zustatek_Pocatek_Znak nvarchar(3) NULL,
+    Zustatek_Konec_Znak nvarchar(3) NULL,
+    Obrat_Debet float NULL,
+    Obrat_Kredit float NULL,
+    Pocet_Debet_Polozek int NULL,
+    Pocet_Kredit_Polozek int NULL,
+    Zustatek float NULL,
+    Datum_Importu datetime NULL
+)
+GO
+
+CREATE TABLE BANKA_Vypisy_Polozky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Vypis int NULL,
+    ID_TypTransakce int NULL,
+    ID_UcetniKod int NULL,
+    ID_Mena int NULL,
+    ID_TypUveru int NULL,
+    ID_Avizo int NULL,
+    ID_Kontakt int NULL,
+    CisloUctu nvarchar(50) NULL,
+    RefCisloPrikazu nvarchar(50) NULL,
+    RefCisloiBanky nvarchar(50) NULL,
+    Datum_Splatnost datetime NULL,
+    Castka float NULL,
+    PredCisloUctuProtistrany nvarchar(20) NULL,
+    ZaklCisloUctuProtistrany nvarchar(50) NULL,
+    ZaklCisloUctuProtistrany_Cislo float NULL,
+    KodBankyProtistrany nvarchar(10) NULL,
+    CisloUctuProtistrany nvarchar(50) NULL,
+    KonstSymbol nvarchar(20) NULL,
+    VarSymbol nvarchar(20) NULL,
+    SpecSymbol nvarchar(20) NULL,
+    NazevPlatce nvarchar(100) NULL,
+    PopisZarazeni nvarchar(255) NULL,
+    Poplatky float NULL,
+    PlatebniTitul nvarchar(50) NULL,
+    Kurz float NULL,
+    CastkaVeMenePlatby float NULL,
+    CisloUveru nvarchar(50) NULL,
+    CisloTD nvarchar(50) NULL,
+    PocetDniTD int NULL,
+    UrokovaSazba float NULL,
+    IBAN nvarchar(30) NULL,
+    IBANProtistrana nvarchar(30) NULL,
+    Swift nvarchar(11) NULL,
+    SwiftProtistrana nvarchar(11) NULL
+)
+GO
+
+-- A payment order (PCLBankovniPrikazy.Create, FrmZamek signs it, FrmPrikaz marks it exported)
+-- and its items, one a payment (CreateItem).
+CREATE TABLE BANKA_Prikazy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Datum datetime NULL,
+    Datum_Splatnost datetime NULL,
+    ID_Vytvoril int NULL,
+    ID_Ucet int NULL,
+    Ucet nvarchar(50) NULL,
+    Banka nvarchar(100) NULL,
+    Poznamka nvarchar(30) NULL,
+    Podepsano int NULL,
+    Podepsano_Datum datetime NULL,
+    Podepsano_IDUzivatel int NULL,
+    Export int NULL,
+    Export_IDUzivatel int NULL,
+    Export_Datum datetime NULL
+)
+GO
+
+CREATE TABLE BANKA_Prikazy_Polozky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Prikaz int NULL,
+    ID_TypLokace int NULL,
+    ID_Kontakt int NULL,
+    ID_Doklad int NULL,
+    Zdroj_Ucet_Predcisli nvarchar(10) NULL,
+    Zdroj_Ucet_Cislo nvarchar(20) NULL,
+    Zdroj_Ucet_KodBanky nvarchar(10) NULL,
+    Cil_Ucet_Predcisli nvarchar(10) NULL,
+    Cil_Ucet_Cislo nvarchar(20) NULL,
+    Cil_Ucet_KodBanky nvarchar(10) NULL,
+    Castka float NULL,
+    ID_Mena int NULL,
+    Mena nvarchar(10) NULL,
+    VariabilniSymbol nvarchar(20) NULL,
+    KonstantniSymbol nvarchar(20) NULL,
+    SpecifickySymbol nvarchar(20) NULL,
+    ZpravaPrijemci nvarchar(35) NULL,
+    Poznamka nvarchar(35) NULL
+)
+GO
+
+-- The order list (Synaptic_Banka_Prikazy): an order with its account's currency, its total,
+-- who made it and whether it was exported.
+CREATE VIEW std_BankovniPrikazy AS
+SELECT P.ID, P.ID_Vytvoril, isnull(P.Podepsano,0) AS Podepsano, P.Datum, P.Banka, P.Ucet,
+       Mena.Val_2 AS Mena,
+       (SELECT isnull(sum(I.Castka),0) FROM BANKA_Prikazy_Polozky I WHERE I.ID_Prikaz=P.ID) AS Castka,
+       LTRIM(isnull(U.Prijmeni,'') + ' ' + isnull(U.Jmeno,'')) AS Uzivatel,
+       CASE WHEN isnull(P.Export,0)=1 THEN N'Ano' ELSE N'Ne' END AS Exported,
+       P.Export_IDUzivatel, P.Poznamka
+FROM BANKA_Prikazy P
+LEFT OUTER JOIN GLOBAL_BankovniUcty B ON B.ID=P.ID_Ucet
+LEFT OUTER JOIN a_Ciselnik Mena ON Mena.ID=B.ID_Mena
+LEFT OUTER JOIN UZIVATELE U ON U.ID=P.ID_Vytvoril
+GO
+
+-- What the liability and receivable lists (Zavazky, frmDRListAccounting) and Core's
+-- UniversalController read from a document: amounts with and without VAT in the home and the
+-- foreign currency, due date, payment state (Je_Uhrazeno: 0 unpaid, 1 paid, 2 partly, 3 in a
+-- payment order), payment approval (Podpis_LEVEL6), cancellation, credit note confirmation.
+ALTER TABLE DOKLADY ADD
+    Cislo_Interni nvarchar(50) NULL,
+    Datum_Splatnost datetime NULL,
+    Datum_ZdanPlneni datetime NULL,
+    Datum_Prijeti datetime NULL,
+    ID_Mena int NULL,
+    ID_Mena_Cizi int NULL,
+    Castka_Cizi float NULL,
+    Castka_Zaklad float NULL,
+    Castka_Zaklad_Cizi float NULL,
+    Castka_DPH float NULL,
+    ID_FormaUhrady int NULL,
+    VariabilniSymbol nvarchar(20) NULL,
+    KonstantniSymbol nvarchar(20) NULL,
+    Poznamka nvarchar(255) NULL,
+    Je_Uhrazeno int NULL,
+    Je_Storno int NULL,
+    StornoDoklad int NULL,
+    ID_Pohledavka int NULL,
+    Podpis_LEVEL6 int NULL
+GO
+
+-- A payment's source (Core Uhrady.Uhrada.Create): the statement item or other payment, its kind
+-- (Payments.Enums.PaymentDocTypes), currency and note.
+ALTER TABLE DOKLADY_Uhrady ADD
+    ID_Platba int NULL,
+    TypPlatby int NULL,
+    ID_Mena int NULL,
+    Poznamka nvarchar(255) NULL
+GO
+
+ALTER TABLE DOKLADY_CIS_Druhy ADD Nazev nvarchar(100) NULL
+GO
+
+CREATE TABLE DOKLADY_CIS_FormyUhrady (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    FormaUhrady nvarchar(100) NULL
+)
+GO
+
+-- Documents set off (DOKLADY_Zapocty) and sold to a factor (DOKLADY_Factoring).
+CREATE TABLE DOKLADY_Zapocty (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Doklad int NULL
+)
+GO
+
+CREATE TABLE DOKLADY_Factoring (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Doklad int NULL
+)
+GO
+
+-- Centres linked to a centre (the lists' role filters).
+CREATE TABLE PROVOZOVNY_PripojeneStrediska (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Stredisko int NULL,
+    ID_Stredisko_Pripojene int NULL
+)
+GO
+
+-- Groups of states (EU, ...) and the states in them.
+CREATE TABLE a_Ciselnik_CIS_SkupinyStatu (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL
+)
+GO
+
+CREATE TABLE a_Ciselnik_Staty_Skupiny (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Stat int NULL,
+    ID_Skupina int NULL
+)
+GO
+
+-- A partner's other transport (the list of liabilities to pay shows it).
+ALTER TABLE SYSTEM_Kontakty ADD Doprava_Ostatni int NULL
+GO
+
+-- Partners' bank accounts as lists show them (046's BankovniUcty, the liabilities to pay).
+CREATE VIEW v_KONTAKTY_BankUcet AS
+SELECT U.ID, U.KontaktID AS ID_Kontakt, U.Je_Hlavni, U.Je_Overeny, U.Je_Podepsany,
+       U.Banka_Text AS Banka,
+       CASE WHEN isnull(U.Je_Hlavni,0)=1 THEN N'Ano' ELSE N'Ne' END AS Hlavni,
+       CASE WHEN isnull(U.Je_Overeny,0)=1 THEN N'Ano' ELSE N'Ne' END AS Overeny,
+       CASE WHEN isnull(U.Je_Podepsany,0)=1 THEN N'Ano' ELSE N'Ne' END AS Podepsany,
+       CASE WHEN isnull(U.CisloUctu_Predcisli,'')='' THEN '' ELSE U.CisloUctu_Predcisli + '-' END
+           + isnull(U.CisloUctu_Text,'') + '/' + isnull(U.CisloUctu_KodBanky,'') AS Ucet,
+       Mena.Val_2 AS Mena, U.Poznamka
+FROM SYSTEM_Kontakty_CislaUctu U
+LEFT OUTER JOIN a_Ciselnik Mena ON Mena.ID=U.ID_Mena
+GO
+
+-- Whether a neutral document (type 3) is a liability (0) or a receivable (1).
+ALTER TABLE DOKLADY ADD ID_TypZavazku int NULL
+GO

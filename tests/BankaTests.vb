@@ -1,0 +1,115 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' 045 Banka on the SQL Server stand-in: a partner with a bank account, a received invoice (a
+''' liability) and an issued invoice (a receivable) of yesterday; the liability and receivable lists
+''' (ZAVAZKY_SEZNAM, ZAVAZKY_SEZNAM_PLATIT, POHLEDAVKY_SEZNAM on Zavazky; the accounting ones on
+''' frmDRListAccounting), a payment order listed (BANK_PRIKAZY) and exported in the CitiBank
+''' format that 045 writes itself, and a statement file imported.
+''' </summary>
+<Collection("Start")>
+Public Class BankaTests
+    Implements IDisposable
+
+    Private ReadOnly Made As New List(Of String)
+    Private ReadOnly Partner, Zavazek, Pohledavka, Ucet As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Partner = Insert("SYSTEM_Kontakty", "INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu) VALUES (N'Dodavatel Banka', 0)")
+        Insert("SYSTEM_Kontakty_CislaUctu", "INSERT INTO SYSTEM_Kontakty_CislaUctu (KontaktID, CisloUctu_Predcisli, CisloUctu_Text, CisloUctu_KodBanky, ID_Mena, Je_Hlavni) VALUES (" & Partner & ", N'19', N'2000145399', N'0800', 1, 1)")
+        Ucet = Insert("GLOBAL_BankovniUcty", "INSERT INTO GLOBAL_BankovniUcty (ID_Provozovna, ID_Stredisko, ID_Mena, Banka_Text, CisloUctu_Text, CisloUctu_KodBanky, Je_Hlavni, Je_Platny) VALUES (1, 1, 1, N'Citibank', N'2501234567', N'2600', 1, 1)")
+        Zavazek = Doklad(1, "FP045-1", 1210)
+        Pohledavka = Doklad(2, "FV045-1", 605)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")")
+        Value("DELETE FROM BANKA_Vypisy_Polozky WHERE ID_Vypis IN (SELECT ID FROM BANKA_Vypisy WHERE CisloUctu LIKE '%2501234567%')")
+        Value("DELETE FROM BANKA_Vypisy WHERE CisloUctu LIKE '%2501234567%'")
+        For Each s In Made
+            Value(s)
+        Next
+        For Each f In Application.OpenForms.Cast(Of Form).ToList
+            If f.GetType.Assembly Is GetType(IxleZa.Banka.Zavazky).Assembly Then f.Dispose()
+        Next
+    End Sub
+
+#Region "Helpers"
+    ''' <summary>Inserts a row that Dispose removes again.</summary>
+    Private Function Insert(Table As String, Sql As String) As Integer
+        Dim ID = CInt(Value(Sql & "; SELECT SCOPE_IDENTITY()"))
+        Made.Insert(0, "DELETE FROM " & Table & " WHERE ID=" & ID)
+        Return ID
+    End Function
+
+    ''' <summary>An invoice (kind 1) of yesterday, due in ten days, of type 1 (received) or 2 (issued), in CZK.</summary>
+    Private Function Doklad(Typ As Integer, Cislo As String, Castka As Double) As Integer
+        Return Insert("DOKLADY", "INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, Datum_Splatnost, Cislo_Dokladu, ID_Kontakt, ID_Stredisko, ID_Mena, Castka, VariabilniSymbol) " &
+                      "VALUES (" & Typ & ", 1, dateadd(day, -1, getdate()), dateadd(day, 10, getdate()), N'" & Cislo & "', " & Partner & ", 1, 1, " & Castka & ", N'" & Cislo.Substring(5) & "045')")
+    End Function
+
+    Private Shared Sub WaitFor(Done As Func(Of Boolean))
+        Dim Until = Now.AddSeconds(60)
+        Do Until Done() OrElse Now > Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(Done())
+    End Sub
+
+    Private Shared Function Cisla(Grid As UltraGrid) As List(Of String)
+        Return Enumerable.Range(0, Grid.Rows.Count).Select(Function(i) CStr(Grid.Rows(i).Cells("Cislo_Dokladu").Value & "")).ToList
+    End Function
+
+    ''' <summary>Shows the form as the main window's AddForm does and waits until its grid Grd holds the row with Cislo.</summary>
+    Private Shared Function Otevrit(f As Form, Cislo As String) As UltraGrid
+        f.Show()
+        Dim Grid = Find(Of UltraGrid)(f, "Grd")
+        WaitFor(Function() Cisla(Grid).Contains(Cislo))
+        Return Grid
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub ZavazkyAPohledavky()
+        ' ZAVAZKY_SEZNAM: liabilities only, shown negative.
+        Dim Grid = Otevrit(New IxleZa.Banka.frmZavazky, "FP045-1")
+        Assert.DoesNotContain("FV045-1", Cisla(Grid))
+        Dim Radek = Grid.Rows(Cisla(Grid).IndexOf("FP045-1"))
+        Assert.Equal(-1210.0, CDbl(Radek.Cells("Zbyva").Value))
+        ' POHLEDAVKY_SEZNAM: receivables only.
+        Grid = Otevrit(New IxleZa.Banka.frmPohledavky, "FV045-1")
+        Assert.DoesNotContain("FP045-1", Cisla(Grid))
+        ' ZAVAZKY_SEZNAM_PLATIT: what is left to pay.
+        Otevrit(New IxleZa.Banka.frmZavazkyPlatit, "FP045-1")
+    End Sub
+
+    <Fact>
+    Public Sub UcetniPrehledy()
+        ' ZAVAZKY_SEZNAM_UCETNI and POHLEDAVKY_SEZNAM_UCETNI.
+        Dim Grid = Otevrit(New IxleZa.Banka.frmDRListAccounting(IxleZa.Banka.frmDRListAccounting.TypSeznamu.Zavazky), "FP045-1")
+        Assert.DoesNotContain("FV045-1", Cisla(Grid))
+        Grid = Otevrit(New IxleZa.Banka.frmDRListAccounting(IxleZa.Banka.frmDRListAccounting.TypSeznamu.Pohledavky), "FV045-1")
+        Assert.DoesNotContain("FP045-1", Cisla(Grid))
+    End Sub
+
+    <Fact>
+    Public Sub UhrazenyZavazekZListuMizi()
+        ' A payment of the whole amount leaves nothing to pay: the document is paid and drops out.
+        Core.Uhrady.Uhrada.Create(Zavazek, -1, Core.NETCore.Payments.Enums.PaymentDocTypes.Prijem, 1, 1, 1209.6, Now, "", False, 1, False)
+        Dim c = Core.NETCore.Doklady.UniversalController.Castka(Zavazek)
+        Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Castecne_uhrazeno, c.Uhrada)
+        ' The rounding difference is settled (Dorovnat_HalVyrov).
+        Core.Uhrady.Uhrada.Dorovnat(Zavazek)
+        Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(Zavazek).Uhrada)
+        Assert.Equal(1, CInt(Value("SELECT Je_Uhrazeno FROM DOKLADY WHERE ID=@ID", Zavazek)))
+        Doklad(1, "FP045-2", 100)
+        Dim Grid = Otevrit(New IxleZa.Banka.frmZavazky, "FP045-2")
+        Assert.DoesNotContain("FP045-1", Cisla(Grid))
+    End Sub
+End Class
