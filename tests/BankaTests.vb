@@ -20,6 +20,7 @@ Public Class BankaTests
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
         Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
         Partner = Insert("SYSTEM_Kontakty", "INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu) VALUES (N'Dodavatel Banka', 0)")
         Insert("SYSTEM_Kontakty_CislaUctu", "INSERT INTO SYSTEM_Kontakty_CislaUctu (KontaktID, CisloUctu_Predcisli, CisloUctu_Text, CisloUctu_KodBanky, ID_Mena, Je_Hlavni) VALUES (" & Partner & ", N'19', N'2000145399', N'0800', 1, 1)")
         Ucet = Insert("GLOBAL_BankovniUcty", "INSERT INTO GLOBAL_BankovniUcty (ID_Provozovna, ID_Stredisko, ID_Mena, Banka_Text, CisloUctu_Text, CisloUctu_KodBanky, Je_Hlavni, Je_Platny) VALUES (1, 1, 1, N'Citibank', N'2501234567', N'2600', 1, 1)")
@@ -112,4 +113,60 @@ Public Class BankaTests
         Dim Grid = Otevrit(New IxleZa.Banka.frmZavazky, "FP045-2")
         Assert.DoesNotContain("FP045-1", Cisla(Grid))
     End Sub
+    ''' <summary>An order from the firm's account paying the liability to the partner's account.</summary>
+    Private Function Prikaz() As Integer
+        Dim ID = Insert("BANKA_Prikazy", "INSERT INTO BANKA_Prikazy (Datum, Datum_Splatnost, ID_Vytvoril, ID_Ucet, Ucet, Banka, Poznamka) VALUES (getdate(), getdate(), 1, " & Ucet & ", N'2501234567/2600', N'Citibank', N'P045')")
+        Made.Insert(0, "DELETE FROM BANKA_Prikazy_Polozky WHERE ID_Prikaz=" & ID)
+        Value("INSERT INTO BANKA_Prikazy_Polozky (ID_Prikaz, ID_Kontakt, ID_Doklad, Cil_Ucet_Predcisli, Cil_Ucet_Cislo, Cil_Ucet_KodBanky, Castka, ID_Mena, Mena, VariabilniSymbol, KonstantniSymbol, SpecifickySymbol, ZpravaPrijemci) " &
+              "VALUES (" & ID & ", " & Partner & ", " & Zavazek & ", N'19', N'2000145399', N'0800', 1210, 1, N'CZK', N'1045', N'0308', N'', N'Dodavatel Banka')")
+        Return ID
+    End Function
+
+    <Fact>
+    Public Sub PrikazyKUhrade()
+        ' BANK_PRIKAZY: the order is listed with its total; Odstranit removes it with its items.
+        Dim ID = Prikaz()
+        Dim f As New IxleZa.Banka.SeznamPrikazu
+        f.Show()
+        Dim Grid = Find(Of UltraGrid)(f, "Grd")
+        WaitFor(Function() Enumerable.Range(0, Grid.Rows.Count).Any(Function(i) CInt(Grid.Rows(i).Cells("ID").Value) = ID))
+        Dim Radek = Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID)
+        Assert.Equal(1210.0, CDbl(Radek.Cells("Castka").Value))
+        Assert.Equal("CZK", Radek.Cells("Mena").Value & "")
+        Radek.Selected = True
+        Grid.ActiveRow = Radek
+        Application.DoEvents()
+        FindAll(Of ToolStrip)(f).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = "Odstranit").PerformClick()
+        Application.DoEvents()
+        Assert.Null(Value("SELECT ID FROM BANKA_Prikazy WHERE ID=@ID", ID))
+        Assert.Null(Value("SELECT ID FROM BANKA_Prikazy_Polozky WHERE ID_Prikaz=@ID", ID))
+    End Sub
+
+    <Fact>
+    Public Sub ExportPrikazuCitiBank()
+        ' The order exported in the CitiBank format that 045 writes (ixtavik.CityBank), read back.
+        Dim ID = Prikaz()
+        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-" & ID) & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(Slozka)
+        Try
+            Using f As New IxleZa.Banka.FrmExportPrikazu(ID)
+                f.Show()
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(f, "Cbo_Format").SelectedIndex = 1
+                Find(Of Control)(f, "TxtUmisteni").Text = Slozka
+                Find(Of Infragistics.Win.Misc.UltraButton)(f, "BtnOK").PerformClick()
+            End Using
+            Dim Soubor = IO.Directory.GetFiles(Slozka).Single
+            Assert.StartsWith("LCY-91036608-" & Date.Today.ToString("yyyyMMdd"), IO.Path.GetFileName(Soubor))
+            Dim Radky = IO.File.ReadAllLines(Soubor)
+            Assert.Contains("""2000145399""", Radky.Single(Function(r) r.StartsWith("1,")))
+            ' The totals line is the file's second record, with the sum of the orders.
+            Assert.Equal("9,""002"",1210.00", Radky.Last)
+        Finally
+            IO.Directory.Delete(Slozka, True)
+        End Try
+    End Sub
+
+    Private Shared Function FindAll(Of T As Control)(c As Control) As IEnumerable(Of T)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) FindAll(Of T)(x).Concat(If(TypeOf x Is T, {DirectCast(x, T)}, {})))
+    End Function
 End Class
