@@ -169,4 +169,45 @@ Public Class BankaTests
     Private Shared Function FindAll(Of T As Control)(c As Control) As IEnumerable(Of T)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) FindAll(Of T)(x).Concat(If(TypeOf x Is T, {DirectCast(x, T)}, {})))
     End Function
+
+    ''' <summary>
+    ''' A CitiBank CZ statement (csv, version 0) as the parser reads it: 15 header fields (account,
+    ''' name, period, balances, numbers of debit and credit items), then 45 fields an item.
+    ''' </summary>
+    Private Shared Function Vypis(Soubor As String) As String
+        Dim Dnes = Date.Today.ToString("ddMMyyyy")
+        Dim Hlavicka = {"H", "2501234567", "Firma", "1", Dnes, Dnes, "", "", "", "", "10000", "1", "8790", "0", "8790"}
+        Dim Polozka(44) As String
+        For i = 0 To 44 : Polozka(i) = "" : Next
+        Polozka(0) = "P" : Polozka(1) = "1" : Polozka(2) = "2501234567" : Polozka(3) = "P045" : Polozka(4) = "R0451234"
+        Polozka(5) = Dnes : Polozka(6) = "1210" : Polozka(7) = "1" : Polozka(8) = "19" : Polozka(9) = "2000145399" : Polozka(10) = "0800"
+        Polozka(11) = "308" : Polozka(12) = "1045" : Polozka(13) = "0" : Polozka(14) = "Dodavatel Banka" : Polozka(37) = "1210"
+        IO.File.WriteAllText(Soubor, String.Join(",", Hlavicka.Concat(Polozka).Select(Function(v) """" & v & """")) & vbCrLf)
+        Return Soubor
+    End Function
+
+    <Fact>
+    Public Sub ImportVypisu()
+        ' The statement as the import wizard reads (Vypis with the chosen bank's filter), checks and
+        ' saves it; the payment is matched to the partner whose account paid it.
+        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-vypis.csv"))
+        ' The bank's dates are read as the Czech system reads them.
+        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+        Try
+            Dim V As New IxleZa.Banka.Vypis(Soubor, IxleZa.Banka.e_Banky.CitiBank_CZ_csv_ver0)
+            Assert.Equal(IxleZa.Banka.Vypis.e_Validate.OK, V.Validate)
+            Assert.Equal(1, V.Mena.ID)
+            Assert.True(V.SaveToDB > 0)
+            Assert.Equal(Partner, CInt(Value("SELECT ID_Kontakt FROM BANKA_Vypisy_Polozky WHERE RefCisloiBanky='R0451234'")))
+            Assert.Equal(-1210.0, CDbl(Value("SELECT Castka FROM BANKA_Vypisy_Polozky WHERE RefCisloiBanky='R0451234'")))
+            ' The same statement again: its item is already there and is not imported twice.
+            Dim Znovu As New IxleZa.Banka.Vypis(Soubor, IxleZa.Banka.e_Banky.CitiBank_CZ_csv_ver0)
+            Znovu.SaveToDB()
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM BANKA_Vypisy_Polozky WHERE RefCisloiBanky='R0451234'")))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Kultura
+            IO.File.Delete(Soubor)
+        End Try
+    End Sub
 End Class
