@@ -9,5 +9,7 @@ Namespace Enums
         [New] = _New
         Insert_New_Row = _New
         Update = _Edit
+        AddNew = _New
+        EDIT = _Edit
     End Enum
 End Namespace

@@ -50,6 +50,19 @@ Public Class Uhrada
         End If
     End Sub
 
+    ''' <summary>Smaže úhradu a spočte znovu stav úhrady jejího dokladu.</summary>
+    Public Shared Sub Delete(ByVal IDUhrada As Integer)
+        Dim IDDoklad As Integer
+        Using cn As SqlConnection = NETCore.Database.Connection
+            Dim cm As New SqlCommand("SELECT ID_Doklad FROM DOKLADY_Uhrady WHERE ID=@ID", cn)
+            cm.Parameters.AddWithValue("@ID", IDUhrada)
+            IDDoklad = CInt(Val(cm.ExecuteScalar & ""))
+            cm.CommandText = "DELETE FROM DOKLADY_Uhrady WHERE ID=@ID"
+            cm.ExecuteNonQuery()
+        End Using
+        If IDDoklad > 0 Then Prepocitat(IDDoklad)
+    End Sub
+
     ''' <summary>Stav úhrady dokladu (Je_Uhrazeno) podle jeho úhrad; doklad ve zpracování zůstává.</summary>
     Private Shared Sub Prepocitat(ByVal IDDoklad As Integer)
         If NETCore.Doklady.UniversalController.StavZavazku(IDDoklad) = NETCore.Doklady.UniversalController.StavyZavazku.VeZpracovani AndAlso

@@ -27,5 +27,16 @@ Public Class InterniUcty
         Next
         Return -1
     End Function
+
+    ''' <summary>
+    ''' Naplni combo ucty firmy (hlavni prvni): hodnota i text je cislo uctu (predcisli-cislo/kod
+    ''' banky), jak ho platba uklada.
+    ''' </summary>
+    Public Shared Sub GetList_InterniUcty(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor)
+        Cbo.Items.Clear()
+        For Each u As Setting.Structures.BankUcet In Setting.SettingForBankaPokladnaUhrady.BankovniUcty
+            Cbo.Items.Add(u.Ucet_Kompletni, u.Ucet_Kompletni)
+        Next
+    End Sub
 End Class
 End Namespace

@@ -44,12 +44,12 @@ Public Class Ciselnik
     ''' ID prvni polozky ciselniku IDCiselnik, jejiz Val_Sloupec odpovida Text podle Metoda; -1,
     ''' kdyz zadna neni.
     ''' </summary>
-    Public Shared Function FindItem(ByVal IDCiselnik As Integer, ByVal Text As String, ByVal Metoda As Enums.MetodaHledani, Optional ByVal Sloupec As Integer = 1) As Integer
+    Public Shared Function FindItem(ByVal IDCiselnik As Integer, ByVal Text As String, ByVal Metoda As Core.Enums.MetodaHledani, Optional ByVal Sloupec As Integer = 1) As Integer
         Dim Vzor As String
         Select Case Metoda
-            Case Enums.MetodaHledani.Presne : Vzor = Text
-            Case Enums.MetodaHledani.Zacina : Vzor = Text & "%"
-            Case Enums.MetodaHledani.Konci : Vzor = "%" & Text
+            Case Core.Enums.MetodaHledani.Presne : Vzor = Text
+            Case Core.Enums.MetodaHledani.Zacina : Vzor = Text & "%"
+            Case Core.Enums.MetodaHledani.Konci : Vzor = "%" & Text
             Case Else : Vzor = "%" & Text & "%"
         End Select
         Dim cm As New SqlCommand("SELECT min(ID) FROM a_Ciselnik with (nolock) WHERE CiselnikID=@ID AND Val_" & CInt(Sloupec) & " LIKE @Vzor", Database.Connection)
