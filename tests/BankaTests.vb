@@ -210,4 +210,56 @@ Public Class BankaTests
             IO.File.Delete(Soubor)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub PlatbaZVypisuUhradiDoklad()
+        ' The imported payment opened as a bank document (BankovniDoklad, as MapClasses hands it
+        ' 045's interface) and matched to the liability by its number: the liability is paid.
+        Core.NETCore.Banka.BankovniDoklad.SetNew(IxleZa.Banka.PCLBankovniDoklady.GetInterface)
+        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-platba.csv"))
+        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+        ' Forms open inside the main window (the user's setting), as AddForm shows them here.
+        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        Try
+            Dim V As New IxleZa.Banka.Vypis(Soubor, IxleZa.Banka.e_Banky.CitiBank_CZ_csv_ver0)
+            V.SaveToDB()
+            Dim Platba = CInt(Value("SELECT ID FROM BANKA_Vypisy_Polozky WHERE RefCisloiBanky='R0451234'"))
+            Core.NETCore.Banka.BankovniDoklad.GetInterface.Open(Platba)
+            Dim F = Application.OpenForms.OfType(Of IxleZa.Banka.FrmPlatba).Last
+            Dim Uhrady = Find(Of Core.Synaptic_Doklady_Uhrady)(F, "Synaptic_Doklady_Uhrady1")
+            WithDialog(Sub() Find(Of Button)(Uhrady, "BtnPridat").PerformClick(),
+                       Sub(d)
+                           Find(Of TextBox)(d, "TxtCislo_Dokladu").Text = "FP045-1"
+                           Find(Of Button)(d, "BtnOK").PerformClick()
+                       End Sub)
+            Assert.Equal(Zavazek, CInt(Value("SELECT ID_Doklad FROM DOKLADY_Uhrady WHERE ID_Platba=@ID", Platba)))
+            Assert.Equal(1210.0, CDbl(Value("SELECT Castka_Cizi FROM DOKLADY_Uhrady WHERE ID_Platba=@ID", Platba)))
+            Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(Zavazek).Uhrada)
+            Assert.Equal(1, Find(Of UltraGrid)(Uhrady, "Grd").Rows.Count)
+        Finally
+            Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
+            Threading.Thread.CurrentThread.CurrentCulture = Kultura
+            IO.File.Delete(Soubor)
+        End Try
+    End Sub
+
+    ''' <summary>Runs Action, which opens the edit dialog modally; Fill gets the open dialog.</summary>
+    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.FrmUpravaZaznamu))
+        Dim Done As Boolean = False
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Done Then Return
+                                      Dim Dlg = Application.OpenForms.OfType(Of Core.FrmUpravaZaznamu).LastOrDefault()
+                                      If Dlg Is Nothing OrElse Not Dlg.Visible Then Return
+                                      Done = True
+                                      Fill(Dlg)
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+        Assert.True(Done)
+    End Sub
 End Class
