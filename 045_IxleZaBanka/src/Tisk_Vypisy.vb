@@ -71,7 +71,7 @@ Public Class Tisk_Vypisy
     ''' </summary>
     Private Sub CboDokument_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboDokument.ValueChanged
         Try
-            Dim Setting As PrintDocumentSetting = SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
+            Dim Setting As Core.[Shared].Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
             nm_Kopie.Value = Setting.Copies
             Set_Printer(Setting.Printer)
             Set_Quality(Val(Setting.Quality))
@@ -130,7 +130,7 @@ Public Class Tisk_Vypisy
 
             End If
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
