@@ -188,26 +188,42 @@ Public Class BankaTests
 
     <Fact>
     Public Sub ImportVypisu()
-        ' The statement as the import wizard reads (Vypis with the chosen bank's filter), checks and
-        ' saves it; the payment is matched to the partner whose account paid it.
-        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-vypis.csv"))
+        ' The bank document interface's import (FrmImport, the folder of the setting) hands the
+        ' file to the wizard, which reads it with the chosen bank's format, checks and saves it and
+        ' archives the file; the payment is matched to the partner whose account paid it.
+        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-import") & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(Slozka)
+        Vypis(Slozka & "vypis.csv")
+        Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100045001")
+        Value("INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (100045001, N'" & Slozka & "')")
+        Core.NETCore.Banka.BankovniDoklad.SetNew(IxleZa.Banka.PCLBankovniDoklady.GetInterface)
         ' The bank's dates are read as the Czech system reads them.
         Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
         Try
-            Dim V As New IxleZa.Banka.Vypis(Soubor, IxleZa.Banka.e_Banky.CitiBank_CZ_csv_ver0)
-            Assert.Equal(IxleZa.Banka.Vypis.e_Validate.OK, V.Validate)
-            Assert.Equal(1, V.Mena.ID)
-            Assert.True(V.SaveToDB > 0)
+            Core.NETCore.Banka.BankovniDoklad.GetInterface.Import()
+            Dim Import = Application.OpenForms.OfType(Of IxleZa.Banka.FrmImport).Last
+            Assert.Equal("vypis.csv", Find(Of ListView)(Import, "LstFiles").Items(0).Text)
+            Find(Of Button)(Import, "BtnAll").PerformClick()
+            Find(Of Button)(Import, "BtnStart").PerformClick()
+            Dim Wizard = Application.OpenForms.OfType(Of IxleZa.Banka.ImportWizard).Last
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Wizard, "CboFiltr").SelectedIndex = 0
+            For Krok = 1 To 3
+                Find(Of Button)(Wizard, "BtnFwd").PerformClick()
+                Application.DoEvents()
+            Next
             Assert.Equal(Partner, CInt(Value("SELECT ID_Kontakt FROM BANKA_Vypisy_Polozky WHERE RefCisloiBanky='R0451234'")))
             Assert.Equal(-1210.0, CDbl(Value("SELECT Castka FROM BANKA_Vypisy_Polozky WHERE RefCisloiBanky='R0451234'")))
+            Assert.Equal(1, CInt(Value("SELECT ID_Mena FROM BANKA_Vypisy WHERE CisloUctu='2501234567'")))
+            Assert.True(IO.File.Exists(Slozka & "2501234567_CitiBank_CZ_csv_ver0" & IO.Path.DirectorySeparatorChar & "vypis.csv"))
             ' The same statement again: its item is already there and is not imported twice.
-            Dim Znovu As New IxleZa.Banka.Vypis(Soubor, IxleZa.Banka.e_Banky.CitiBank_CZ_csv_ver0)
+            Dim Znovu As New IxleZa.Banka.Vypis(Vypis(Slozka & "znovu.csv"), IxleZa.Banka.e_Banky.CitiBank_CZ_csv_ver0)
             Znovu.SaveToDB()
             Assert.Equal(1, CInt(Value("SELECT count(*) FROM BANKA_Vypisy_Polozky WHERE RefCisloiBanky='R0451234'")))
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = Kultura
-            IO.File.Delete(Soubor)
+            Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100045001")
+            IO.Directory.Delete(Slozka, True)
         End Try
     End Sub
 
