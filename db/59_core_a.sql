@@ -1,13 +1,6 @@
--- Core screens of issue 10 (first half): user roles (Core.frmUzivateleRole), the exchange rate
+-- Core screens of issue 10 (first half): user roles (Core.frmUzivateleRole; table in 53_partneri), the exchange rate
 -- list (Core.FrmKurzovniListek; 038 ExchangeRates reads the rate of a day from it) and the change
 -- log (Core.NETCore.ChangeLog.UI.ShowChangeLog).
-CREATE TABLE UZIVATELE_Role (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    Nazev nvarchar(100) NULL,
-    Popis nvarchar(255) NULL
-)
-GO
-
 CREATE TABLE GLOBAL_KurzyMen (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Mena int NULL,

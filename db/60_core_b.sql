@@ -31,19 +31,7 @@ CREATE TABLE SKLAD_CIS_ProduktoveSkupiny (
 )
 GO
 
--- Import sessions (NETCore.Import.ImportSessions; Importy_Prehled, frmPrehledImportu).
-CREATE TABLE IMPORT_Sessions (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    Nazev nvarchar(200) NULL,
-    Popis nvarchar(500) NULL,
-    Soubor nvarchar(500) NULL,
-    ID_Uzivatel int NULL,
-    DatumZahajeni datetime NULL,
-    DatumUkonceni datetime NULL,
-    Vysledek nvarchar(max) NULL
-)
-GO
-
+-- Import sessions (NETCore.Import.ImportSessions): table IMPORT_Sessions in 53_partneri.sql.
 -- Locked months (LockPeriod, FrmPeriodLocking; Periody.Overovani).
 CREATE TABLE PERIODY_Uzamceni (
     ID int IDENTITY(1,1) PRIMARY KEY,

@@ -25,8 +25,8 @@ GO
 
 -- The partner's currency (prices in the result grid are shown in it); a supplier's priority,
 -- hiding when out of stock and short name in the shop.
+-- (ID_Mena is added in 53_partneri.sql.)
 ALTER TABLE SYSTEM_KONTAKTY ADD
-    ID_Mena int NULL,
     JeDodavatel_Priorita int NULL,
     JeDodavatel_SkrytKdyzNeni_Eshop int NULL,
     JeDodavatel_ZkratkaEshop nvarchar(20) NULL
@@ -47,17 +47,13 @@ GO
 -- VAT rates (Hodnota in per cent).
 CREATE TABLE GLOBAL_DPH_Sazby (
     ID int IDENTITY(1,1) PRIMARY KEY,
+    IDKey int NULL,
     Hodnota float NULL
 )
 GO
 
--- Stock that suppliers report per group.
-CREATE TABLE SYSTEM_Kontakty_Dodavatele_StavSkladu (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Skupina int NULL,
-    ID_Produkt int NULL,
-    MJ_Skladem float NULL
-)
+-- Stock that suppliers report per group (table in 53_partneri.sql).
+ALTER TABLE SYSTEM_Kontakty_Dodavatele_StavSkladu ADD ID_Skupina int NULL
 GO
 
 -- The customer's basket (ID_Objednavka -1: not yet ordered).
@@ -71,14 +67,7 @@ CREATE TABLE SHOP_Basket (
 )
 GO
 
--- A partner's contacts (TypKontaktuID 424: e-shop e-mail; Core's Partneri.Email).
-CREATE TABLE SYSTEM_Kontakty_SeznamKontaktu (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    KontaktID int NULL,
-    TypKontaktuID int NULL,
-    ObsahKontaktu nvarchar(255) NULL
-)
-GO
+-- A partner's contacts (SYSTEM_Kontakty_SeznamKontaktu): table in 53_partneri.sql.
 
 -- Searches of the shop's customers (TecDocSearchEngine.SearchHistory2) and their saved vehicles.
 CREATE TABLE SHOP_SearchHistory (

@@ -83,8 +83,10 @@ GO
 -- Products by group: a group and a supplier's product are both SKLAD_Produkty rows (the
 -- product's ID_Parent is its group); the lists join the group's code and name from here.
 CREATE VIEW std_Produkty AS
-SELECT SKLAD_Produkty.ID, SKLAD_Produkty.Kod_Zbozi, SKLAD_CIS_Nazvy.Nazev AS Nazev_Polozky
-FROM SKLAD_Produkty LEFT JOIN SKLAD_CIS_Nazvy ON SKLAD_CIS_Nazvy.ID = SKLAD_Produkty.ID_Nazev
+SELECT P.ID, P.Kod_Zbozi, N.Nazev AS Nazev_Polozky, S.Nazev AS Sortiment, P.TecDoc_BrandName
+FROM SKLAD_Produkty P
+LEFT JOIN SKLAD_CIS_Nazvy N ON N.ID = P.ID_Nazev
+LEFT JOIN SKLAD_CIS_ProduktoveSkupiny S ON S.ID = P.ID_Sortiment
 GO
 
 ALTER TABLE SKLAD_Produkty ADD
@@ -116,18 +118,10 @@ ALTER TABLE DOKLADY_Polozky ADD
     Cena_MJ_Nakupni float NULL
 GO
 
--- A user's role and what the role lets him see in a section (User.RoleOption).
+-- A user's role and what the role lets him see in a section (User.RoleOption): UZIVATELE.ID_Role
+-- and UZIVATELE_Role_Sekce are in 53_partneri.sql.
 ALTER TABLE UZIVATELE ADD
-    ID_Role int NULL,
     set_VsechnaStrediska int NULL
-GO
-
-CREATE TABLE UZIVATELE_Role_Sekce (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Role int NULL,
-    ID_Sekce int NULL,
-    ID_Volba int NULL
-)
 GO
 
 -- Production orders (FLVyroba): the product (group), quantity and unit price, state (Valid).

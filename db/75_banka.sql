@@ -188,42 +188,17 @@ GO
 -- payment order), payment approval (Podpis_LEVEL6), cancellation, credit note confirmation.
 ALTER TABLE DOKLADY ADD
     Cislo_Interni nvarchar(50) NULL,
-    Datum_Splatnost datetime NULL,
-    Datum_ZdanPlneni datetime NULL,
     Datum_Prijeti datetime NULL,
-    ID_Mena int NULL,
-    ID_Mena_Cizi int NULL,
-    Castka_Cizi float NULL,
-    Castka_Zaklad float NULL,
     Castka_Zaklad_Cizi float NULL,
     Castka_DPH float NULL,
-    ID_FormaUhrady int NULL,
-    VariabilniSymbol nvarchar(20) NULL,
     KonstantniSymbol nvarchar(20) NULL,
-    Poznamka nvarchar(255) NULL,
     Je_Uhrazeno int NULL,
-    Je_Storno int NULL,
     StornoDoklad int NULL,
     ID_Pohledavka int NULL,
     Podpis_LEVEL6 int NULL
 GO
 
--- A payment's source (Core Uhrady.Uhrada.Create): the statement item or other payment, its kind
--- (Payments.Enums.PaymentDocTypes), currency and note.
-ALTER TABLE DOKLADY_Uhrady ADD
-    ID_Platba int NULL,
-    TypPlatby int NULL,
-    ID_Mena int NULL,
-    Poznamka nvarchar(255) NULL
-GO
-
 ALTER TABLE DOKLADY_CIS_Druhy ADD Nazev nvarchar(100) NULL
-GO
-
-CREATE TABLE DOKLADY_CIS_FormyUhrady (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    FormaUhrady nvarchar(100) NULL
-)
 GO
 
 -- Documents set off (DOKLADY_Zapocty) and sold to a factor (DOKLADY_Factoring).

@@ -266,11 +266,11 @@ Public Class BankaTests
             Dim Uhrady = Find(Of Core.Synaptic_Doklady_Uhrady)(F, "Synaptic_Doklady_Uhrady1")
             WithDialog(Sub() Find(Of Button)(Uhrady, "BtnPridat").PerformClick(),
                        Sub(d)
-                           Find(Of TextBox)(d, "TxtCislo_Dokladu").Text = "FP045-1"
+                           Find(Of TextBox)(d, "Cislo_Dokladu").Text = "FP045-1"
                            Find(Of Button)(d, "BtnOK").PerformClick()
                        End Sub)
-            Assert.Equal(Zavazek, CInt(Value("SELECT ID_Doklad FROM DOKLADY_Uhrady WHERE ID_Platba=@ID", Platba)))
-            Assert.Equal(1210.0, CDbl(Value("SELECT Castka_Cizi FROM DOKLADY_Uhrady WHERE ID_Platba=@ID", Platba)))
+            Assert.Equal(Zavazek, CInt(Value("SELECT ID_Doklad FROM DOKLADY_Uhrady WHERE ID_Uhrada=@ID", Platba)))
+            Assert.Equal(1210.0, CDbl(Value("SELECT Castka_Cizi FROM DOKLADY_Uhrady WHERE ID_Uhrada=@ID", Platba)))
             Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(Zavazek).Uhrada)
             Assert.Equal(1, Find(Of UltraGrid)(Uhrady, "Grd").Rows.Count)
         Finally
@@ -281,12 +281,12 @@ Public Class BankaTests
     End Sub
 
     ''' <summary>Runs Action, which opens the edit dialog modally; Fill gets the open dialog.</summary>
-    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.FrmUpravaZaznamu))
+    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.EditorZaznamu))
         Dim Done As Boolean = False
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
                                       If Done Then Return
-                                      Dim Dlg = Application.OpenForms.OfType(Of Core.FrmUpravaZaznamu).LastOrDefault()
+                                      Dim Dlg = Application.OpenForms.OfType(Of Core.EditorZaznamu).LastOrDefault()
                                       If Dlg Is Nothing OrElse Not Dlg.Visible Then Return
                                       Done = True
                                       Fill(Dlg)

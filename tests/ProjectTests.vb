@@ -41,6 +41,42 @@ Public Class ProjectTests
         Public Overrides Function OpenPerson(ID As Integer) As Boolean
             Return False
         End Function
+        Public Overrides Function List(HledanyText As String) As Integer
+            Return ID
+        End Function
+        Public Overrides Function List(HledanyText As String, Metoda As Core.Enums.MetodaHledani) As Integer
+            Return ID
+        End Function
+        Public Overrides Function List(HledanyText As String, StavKarty As Core.NETCore.Partneri.Enums.StavKarty, PravniForma As Core.NETCore.Partneri.Enums.PravniForma, Metoda As Core.Enums.MetodaHledani, Rozsah As Core.NETCore.Partneri.Enums.RozsahHledani, ViewBranchSelect As Boolean) As Integer
+            Return ID
+        End Function
+        Public Overrides Function Add_Provozovna(IDSidlo As Integer) As Integer
+            Return -1
+        End Function
+        Public Overrides Function Add_Dealer(IDSidlo As Integer) As Integer
+            Return -1
+        End Function
+        Public Overrides Function AK_Upresnit_Provozovnu(IDSidlo As Integer) As Integer
+            Return -1
+        End Function
+        Public Overrides Sub ShowSetting_Supplier(IDSupplier As Integer, Sekce As Core.NETCore.Partneri.UI.SupllierSection)
+        End Sub
+        Public Overrides Sub ShowSetting_EDI(IDSupplier As Integer)
+        End Sub
+        Public Overrides Sub ShowPriceSetting(IDpartner As Integer)
+        End Sub
+        Public Overrides Function SupplierEditCode(IDMinicross As Integer) As Boolean
+            Return False
+        End Function
+        Public Overrides Function SupplierAddCode(IDSupplier As Integer, SupplierCode As String, SupplierPrefix As String, SupplierBrand As String, SuppplierName As String) As Integer
+            Return -1
+        End Function
+        Public Overrides Sub ShowCRM()
+        End Sub
+        Public Overrides Sub ShowCRM(IDPartner As Integer)
+        End Sub
+        Public Overrides Sub ShowCRM(IDPartner As Integer, IDDoklad As Integer)
+        End Sub
     End Class
 
     Public Sub New(Fixture As StartFixture)

@@ -8,6 +8,7 @@ Public Class NForm
         ' Jmena z designeru jinych verzi formulare.
         Accept = _ConfirmDialog
         Valid = _ConfirmDialog
+        Close = 2
     End Enum
 
 #Region "Local Variables"

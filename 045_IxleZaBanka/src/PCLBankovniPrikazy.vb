@@ -179,7 +179,7 @@ Public Class PCLBankovniPrikazy
                 IDMena = castkaObj.IDMenaCizi
 
                 ' The target account is the partner's account for the document's currency.
-                IDCilBankUcet = Core.NETCore.Partneri.Partner.BankovniUcet(IDKontakt, IDMena).ID
+                IDCilBankUcet = Core.NETCore.Partneri.Partner.BankovniUcetProPlatbu(IDKontakt, IDMena).ID
                 ' The specific symbol stays empty, the partner's name becomes the message to the
                 ' recipient, and the note is empty.
                 CreateItem = CreateItem(IDPrikaz, IDCilBankUcet, castka, IDMena, VS, Ks, SS, IDKontakt, Nazev_Kontakt, "", IDDoklad)

@@ -18,19 +18,20 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Percentage = 0 : DataInterval : Smart
     End Enum
     Public Enum ChartTypeData
-        XAxisValues = 0 : XSeries : YAxisValues : YSeries : ChartAndLegend : Primary : ItemLabels : VariesBySeries : Row : RowData
+        XAxisValues = 0 : XSeries : YAxisValues : YSeries : ChartAndLegend : Primary : ItemLabels : VariesBySeries : Row : RowData : DefaultData : CategorySeries : XDateTimeYValue
     End Enum
     Public Enum ColorModels
         LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style : LinearStart
     End Enum
     Public Enum ColorScaling
-        None = 0 : Increasing : Decreasing : Random : Oscillating
+        None = 0 : Increasing : Decreasing : Random : Oscillating : Series
     End Enum
     Public Enum LegendLocation
         Left = 0 : Right : Top : Bottom : Inside
     End Enum
     Public Enum LineDrawStyle
         Solid = 0 : Dash : Dot : DashDot : DashDotDot : None
+        [Default] = 0
     End Enum
     Public Enum PaintElementType
         None = 0 : SolidFill : Gradient : Hatch : Image : CustomBrush
@@ -39,7 +40,7 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Horizontal = 0 : VerticalLeftFacing : VerticalRightFacing : Custom
     End Enum
     Public Enum TooltipStyle
-        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent
+        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent : Template
     End Enum
     Public Enum ChartType
         LineChart = 0 : ColumnChart : BarChart : AreaChart : PieChart
@@ -109,6 +110,7 @@ Namespace Infragistics.Win.UltraWinChart
         Public ReadOnly Property MajorGridLines As New ChartGridLines
         Public ReadOnly Property MinorGridLines As New ChartGridLines
         Public ReadOnly Property Margin As New ChartMargin
+        Public ReadOnly Property ScrollScale As New ChartScrollScale
     End Class
     Public Class ChartAxes
         Public Property BackColor As Color
@@ -187,6 +189,7 @@ Namespace Infragistics.Win.UltraWinChart
         Public ReadOnly Property Effects As New ChartEffects
         Public ReadOnly Property Legend As New ChartLegend
         Public ReadOnly Property LineChart As New ChartLineAppearance
+        Public Property AreaChart As New Global.Infragistics.UltraChart.Resources.Appearance.AreaChartAppearance
         Public ReadOnly Property PieChart As New PieChartAppearance
         Public ReadOnly Property DoughnutChart As New PieChartAppearance
         Public ReadOnly Property ColumnChart As New ColumnChartAppearance

@@ -88,13 +88,14 @@ Namespace Infragistics.Win.UltraWinTree
         [Default] = 0 : None : [Single] : SingleAutoDrag : Extended : ExtendedAutoDrag
     End Enum
     Public Enum ShowExpansionIndicator
-        [Default] = 0 : Always : Never : CheckOnExpand : CheckOnDisplay
+        [Default] = 0 : Always : Never : CheckOnExpand : CheckOnDisplay : WhenChildrenNotVisible
     End Enum
     Public Enum Scrollbar
-        [Default] = 0 : Show : ShowIfNeeded : Hide
+        [Default] = 0 : Show : ShowIfNeeded : Hide : None : Always : Both : Horizontal : Vertical
     End Enum
     Public Enum UpdateMode
         [Default] = 0 : OnUpdate : OnCellChange : OnCellChangeOrLostFocus
+        OnActiveNodeChange
     End Enum
 End Namespace
 
@@ -111,13 +112,13 @@ End Namespace
 
 Namespace Infragistics.Win.Misc
     Public Enum SplitButtonDisplayStyle
-        [Default] = 0 : DropDownButtonOnly : DropDownButtonAndSplit : SplitButton
+        [Default] = 0 : DropDownButtonOnly : DropDownButtonAndSplit : SplitButton : Normal : DropDownOnly
     End Enum
 End Namespace
 
 Namespace Infragistics.Win.UltraWinToolbars
     Public Enum DropDownArrowStyle
-        [Default] = 0 : None : Standard : Segmented
+        [Default] = 0 : None : Standard : Segmented : DropDownButton
     End Enum
 End Namespace
 

@@ -118,6 +118,10 @@ Namespace Infragistics.Win.UltraWinGrid
 #Region "Layout"
     ''' <summary>Settings for all bands, kept and applied to the DataGridView where it has a like member.</summary>
     Public Class UltraGridOverride
+        Public Property FixedRowStyle As FixedRowStyle
+        Public Property FixedRowSortOrder As FixedRowSortOrder
+        Public Property FixedRowIndicator As FixedRowIndicator
+        Public Property FixedRowAppearance As New Appearance
         Public Property AllowAddNew As AllowAddNew
         Public Property AllowColMoving As AllowColMoving
         Public Property AllowColSwapping As AllowColSwapping
@@ -276,6 +280,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property BandLabelAppearance As New Appearance
         Public Property PromptAppearance As New Appearance
         Public Property BorderStyle As UIElementBorderStyle
+        Public Property ButtonBorderStyle As UIElementBorderStyle
+        Public Property Style As GroupByBoxStyle
     End Class
 
     ''' <summary>Layout of the grid: its bands and the settings for all of them.</summary>
@@ -288,6 +294,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property SplitterBarVerticalAppearance As New Appearance
         Public Property UseFixedHeaders As Boolean
         Public ReadOnly Grid As UltraGrid
+        ''' <summary>Column scroll regions of the designer; the grid scrolls as one region.</summary>
+        Public ReadOnly Property ColScrollRegions As New List(Of ColScrollRegion)
         Friend Sub New(grid As UltraGrid)
             Me.Grid = grid
             Bands = New BandsCollection(Me)
@@ -345,10 +353,13 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property ViewStyleBand As ViewStyleBand
         Public Property CaptionVisible As DefaultableBoolean
         Public Property CaptionAppearance As New Appearance
-        Public Property EmptyRowSettings As Object
+        Public Property EmptyRowSettings As New EmptyRowSettings
         Public Property LoadStyle As Integer
         Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType)
             Grid.AutoResizeColumns(If(includeHeader, DataGridViewAutoSizeColumnsMode.AllCells, DataGridViewAutoSizeColumnsMode.DisplayedCellsExceptHeader))
+        End Sub
+        Public Sub PerformAutoResizeColumns(includeHeader As Boolean, type As PerformAutoSizeType, includeSummaries As Boolean)
+            PerformAutoResizeColumns(includeHeader, type)
         End Sub
         Public Sub Reset()
         End Sub
@@ -425,6 +436,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property ParentIndex As Integer
         Public Layout As UltraGridLayout
         Friend Bound As Boolean
+        Public Property GroupHeaderLines As Integer = 1
         ''' <summary>Fits the shown columns to their content.</summary>
         Public Sub PerformAutoResizeColumns(sizeHiddenColumns As Boolean, type As PerformAutoSizeType)
             If Layout IsNot Nothing AndAlso Index = 0 Then Layout.Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
@@ -461,6 +473,13 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub New(band As UltraGridBand)
             _band = band
         End Sub
+        ''' <summary>Sorts the bound rows again by the sort columns.</summary>
+        Public Sub RefreshSort(ByVal RegroupRows As Boolean)
+            ApplySort()
+        End Sub
+        Public Overloads Function Add(key As String, descending As Boolean) As UltraGridColumn
+            Return Add(key, descending, False)
+        End Function
         Public Overloads Function Add(key As String, descending As Boolean, groupBy As Boolean) As UltraGridColumn
             If Not _band.Columns.Exists(key) Then _band.Columns.Add(New UltraGridColumn(key))
             Dim col = _band.Columns(key)
@@ -524,6 +543,9 @@ Namespace Infragistics.Win.UltraWinGrid
 
     Public Class ColumnHeader
         Public Property Tag As Object
+        Public Property Selected As Boolean
+        Public Property CheckBoxVisibility As HeaderCheckBoxVisibility
+        Public Property CheckBoxSynchronization As HeaderCheckBoxSynchronization
         Friend Column_ As UltraGridColumn
         Private _caption As String
         Public Property Caption As String
@@ -577,9 +599,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property PreferredCellSize As Size
         Public Property PreferredLabelSize As Size
         Public Property LabelPosition As Integer
-        Public Property AllowCellSizing As RowLayoutSizing
         Public Property MinimumCellSize As Size
         Public Property MinimumLabelSize As Size
+        Public Property AllowCellSizing As RowLayoutSizing
+        Public Property AllowLabelSizing As RowLayoutSizing
     End Class
 
     ''' <summary>A column of a band; its settings go onto the DataGridView column that shows it.</summary>
@@ -620,6 +643,10 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Public Sub New(key As String, index As Integer, ByVal b As Boolean)
             Me.New(key)
+        End Sub
+        Public Sub New(key As String, index As Integer, valueList As Object, sortIndex As Integer, sortIndicator As SortIndicator, hidden As Boolean)
+            Me.New(key)
+            Me.SortIndicator = sortIndicator
         End Sub
         Public Property Key As String
         Public Property Index As Integer
@@ -742,6 +769,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub New(row As UltraGridRow, column As UltraGridColumn)
             Row_ = row : Column_ = column
         End Sub
+        Public Property ButtonAppearance As New Appearance
         Private ReadOnly Property Shown As DataGridViewCell
             Get
                 If Column_.Shown Is Nothing OrElse Column_.Shown.DataGridView Is Nothing Then Return Nothing
@@ -895,6 +923,8 @@ Namespace Infragistics.Win.UltraWinGrid
 
     ''' <summary>A row of the grid, kept for one DataGridView row.</summary>
     Public Class UltraGridRow
+        Public Property AllowFixing As DefaultableBoolean
+        Public Property Fixed As Boolean
         ''' <summary>Whether the row hides its preview (description) area.</summary>
         Public Property AutoPreviewHidden As Boolean = True
         Friend ReadOnly Grid As UltraGrid
@@ -941,6 +971,17 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Not Shown.IsNewRow
             End Get
         End Property
+        ''' <summary>Rows here belong to one band with no parent rows.</summary>
+        Public ReadOnly Property HasParent As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+        Public Sub ExpandAncestors()
+        End Sub
+        ''' <summary>The bound view keeps its sort, so the row already stands at its sorted place.</summary>
+        Public Sub RefreshSortPosition()
+        End Sub
         Public ReadOnly Property IsGroupByRow As Boolean
             Get
                 Return False
@@ -1114,6 +1155,9 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Class RowsCollection
         Implements IEnumerable(Of UltraGridRow)
         Private ReadOnly _grid As UltraGrid
+        ''' <summary>The rows belong to the grid's data source; nothing is held here to release.</summary>
+        Public Sub Dispose()
+        End Sub
         Friend Sub New(grid As UltraGrid)
             _grid = grid
         End Sub
@@ -1579,6 +1623,9 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>Matches the band's columns with the shown columns and raises the layout and row events.</summary>
         Private Sub Bind()
             If MyBase.DataSource Is Nothing Then Return
+            ' A source with no columns yet (an UltraDataSource whose designer adds them later) has
+            ' nothing to lay out.
+            If Columns.Count = 0 Then Return
             _rowMap.Clear()
             Dim band = DisplayLayout.Bands.EnsureRoot(If(MyBase.DataMember <> "", MyBase.DataMember, "Band 0"))
             band.Bound = True

@@ -35,6 +35,9 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub New(band As UltraGridBand)
             Me.Band = band
         End Sub
+        Public Overloads Function Add(key As String) As UltraGridGroup
+            Return Add(key, key)
+        End Function
         Public Overloads Function Add(key As String, caption As String) As UltraGridGroup
             Dim g As New UltraGridGroup(Band, key, caption)
             MyBase.Add(g)

@@ -160,8 +160,23 @@ Namespace Infragistics.Win.UltraWinTree
     ''' <summary>A node: a TreeNode whose Name is its key.</summary>
     Public Class UltraTreeNode
         Inherits TreeNode
+        ''' <summary>Collapses the node and every node below it.</summary>
+        Public Sub CollapseAll()
+            Collapse(False)
+        End Sub
+        ''' <summary>The top node of the branch holding this node.</summary>
+        Public ReadOnly Property RootNode As UltraTreeNode
+            Get
+                Dim n As UltraTreeNode = Me
+                While n.Parent IsNot Nothing
+                    n = n.Parent
+                End While
+                Return n
+            End Get
+        End Property
         Public Sub New()
             Nodes = New TreeNodesCollection(MyBase.Nodes)
+            Cells = New UltraTreeNodeCellsCollection(Me)
         End Sub
         Public Sub New(key As String)
             Me.New()
@@ -182,7 +197,17 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows ReadOnly Property Nodes As TreeNodesCollection
         Public ReadOnly Property Override As New NodeOverride
         Public ReadOnly Property LeftImages As New List(Of Object)
-        Public ReadOnly Property Cells As New Dictionary(Of String, Object)
+        Public ReadOnly Property Cells As UltraTreeNodeCellsCollection
+        Public Sub SetCellValue(column As UltraTreeNodeColumn, value As Object)
+            Cells(column).Value = value
+        End Sub
+        Public Function GetCellValue(column As UltraTreeNodeColumn) As Object
+            Return Cells(column).Value
+        End Function
+        ''' <summary>Repaints the tree that shows the node.</summary>
+        Public Sub Update()
+            If TreeView IsNot Nothing Then TreeView.Invalidate()
+        End Sub
         Public Property DataKey As Object
         Public Property Visible As Boolean = True
         Public Property Enabled As Boolean = True
@@ -340,6 +365,15 @@ Namespace Infragistics.Win.UltraWinTree
     End Class
 
     Public Class UltraTreeNodeColumn
+        Public Property AllowCellEdit As AllowCellEdit
+        Public Property AllowMoving As Object
+        Public Property AutoSizeMode As ColumnAutoSizeMode
+        Public Property ButtonDisplayStyle As ButtonDisplayStyle
+        Public Property CellAppearance As New Appearance
+        Public Property HeaderAppearance As New Appearance
+        Public Property EditorComponent As Object
+        Public Property Format As String
+        Public ReadOnly Property LayoutInfo As New UltraTreeNodeColumnLayoutInfo
         Public Property Key As String = ""
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
@@ -379,11 +413,19 @@ Namespace Infragistics.Win.UltraWinTree
     End Class
     Public Class UltraTreeColumnSet
         Public Property Key As String = ""
+        Public Property BorderStyleCell As UIElementBorderStyle
+        Public Property CellAppearance As New Appearance
+        Public Property CellWrapText As DefaultableBoolean
         Public ReadOnly Property Columns As New TreeColumnsCollection
     End Class
     Public Class UltraTreeColumnSettings
         Public Property RootColumnSet As New UltraTreeColumnSet
         Public Property AutoFitColumns As Integer
+        Public Property ActiveCellAppearance As New Appearance
+        Public Property CellAppearance As New Appearance
+        Public Property BorderStyleCell As UIElementBorderStyle
+        Public Property CellWrapText As DefaultableBoolean
+        Public Property HeaderStyle As HeaderStyle
     End Class
     Public Class UltraTreeNodeColumnHeaderUIElement
         Inherits UIElement
@@ -421,7 +463,21 @@ Namespace Infragistics.Win.UltraWinTree
         Public Shadows Event AfterSelect As EventHandler(Of SelectEventArgs)
         Public Shadows Event BeforeExpand As EventHandler(Of CancelableNodeEventArgs)
         Public Shadows Event AfterLabelEdit As EventHandler(Of NodeEventArgs)
+        Public Shadows Event AfterCheck As EventHandler(Of NodeEventArgs)
         Public Shadows Event AfterExpand As EventHandler(Of NodeEventArgs)
+        Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
+        Friend Sub OnCellValueChanged(e As CellValueChangedEventArgs)
+            RaiseEvent CellValueChanged(Me, e)
+        End Sub
+        ''' <summary>Cell events of trees with column sets.</summary>
+        Public Event AfterNodeUpdate As EventHandler(Of NodeEventArgs)
+        Public Event BeforeCellEnterEditMode As EventHandler(Of BeforeCellEnterEditModeEventArgs)
+        Public Event BeforeCellExitEditMode As EventHandler(Of BeforeCellExitEditModeEventArgs)
+        Public Event AfterCellExitEditMode As EventHandler(Of AfterCellExitEditModeEventArgs)
+        Protected Overrides Sub OnAfterCheck(e As TreeViewEventArgs)
+            MyBase.OnAfterCheck(e)
+            RaiseEvent AfterCheck(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
+        End Sub
         Protected Overrides Sub OnAfterExpand(e As TreeViewEventArgs)
             MyBase.OnAfterExpand(e)
             RaiseEvent AfterExpand(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
@@ -554,12 +610,20 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property SubItemAppearance As New Appearance
     End Class
     Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
+        Public Property AllowSorting As DefaultableBoolean
         Public Property ItemAppearance As New Appearance
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
+        Public Property VisibleInTilesView As DefaultableBoolean
+        Public Property VisiblePositionInTilesView As Integer
         Public Sub New()
         End Sub
         Public Property VisibleInDetailsView As DefaultableBoolean
+        Public Property AllowSorting As DefaultableBoolean
+        Public Property ShowSortIndicators As DefaultableBoolean
+        Public Property NullText As String
+        Public Property ValueList As Object
+        Public Property EditorComponent As Object
         Public Sub New(key As String)
             Me.Key = key
             Me.Text = key
@@ -642,6 +706,9 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub New(value As Object, subItems As Object())
             Me.New()
             Me.Value = value
+        End Sub
+        Public Sub New(value As Object, subItems As Object(), appearance As Appearance)
+            Me.New(value, subItems)
         End Sub
         ''' <summary>An item with its key; the key is also its text until Value is set.</summary>
         Public Sub New(key As String)
@@ -743,6 +810,11 @@ Namespace Infragistics.Win.UltraWinListView
         Public Sub Add(item As UltraListViewItem)
             item.Selected = True
         End Sub
+        ''' <summary>Selects the item; with clearExistingSelection the others are unselected first.</summary>
+        Public Sub Add(item As UltraListViewItem, clearExistingSelection As Boolean)
+            If clearExistingSelection Then Clear()
+            item.Selected = True
+        End Sub
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return Selected().GetEnumerator
         End Function
@@ -780,6 +852,7 @@ Namespace Infragistics.Win.UltraWinListView
     End Class
     Public Class ItemSettings
         Public Property HideSelection As Boolean
+        Public Property AllowEdit As DefaultableBoolean
         Public Property SelectionType As SelectionType
         Public Property HotTracking As Boolean
         Public Property Appearance As New Appearance
@@ -805,6 +878,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property ColumnHeaderStyle As HeaderStyle
         Public Property ImageSize As Size
         Public Property AutoFitColumns As Integer
+        Public Property ItemSize As Size
     End Class
 
     ''' <summary>List view on a ListView; the main column and the sub-item columns are its columns.</summary>
@@ -1022,8 +1096,15 @@ Namespace Infragistics.Win.UltraActivityIndicator
         Public Sub Start()
             AnimationEnabled = True
         End Sub
+        ''' <summary>Starts the animation; resetPosition is accepted (the marquee restarts by itself).</summary>
+        Public Sub Start(resetPosition As Boolean)
+            Start()
+        End Sub
         Public Sub [Stop]()
             AnimationEnabled = False
+        End Sub
+        Public Sub [Stop](resetPosition As Boolean)
+            [Stop]()
         End Sub
     End Class
 End Namespace

@@ -10,6 +10,19 @@ Namespace Enums
         Insert_New_Row = _New
         Update = _Edit
         AddNew = _New
-        EDIT = _Edit
+        ' Names the parts' forms use for the same two modes.
+        Add = 1
+        AddMode = 1
+        NewDoc = 1
+        SaveNew = 1
+        EditNew = 1
+        acAdd = 1
+        novy_zaznam = 1
+        Vkladani_dokladu = 1
+        Edit = 2
+        EditMode = 2
+        acEdit = 2
+        editovat_zaznam = 2
+        pouzePreferovat = 2
     End Enum
 End Namespace

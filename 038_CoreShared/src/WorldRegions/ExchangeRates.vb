@@ -34,6 +34,13 @@ Public Class ExchangeRates
         OtherDocuments = 800
         ' The use that parts name DateAndRange: the base rate by date and the configured period.
         DateAndRange = _base
+        ' Names the parts use for the same uses.
+        COMMON = _base
+        BasicCurrency = _base
+        Supplier = BuyPriceCalculation
+        GetPurchasePrice = BuyPriceCalculation
+        ProductPrice = SellPriceCalculation
+        Concurence_fromCurrency_ToForMat = ConcurencyPriceCalculation
     End Enum
 
     ''' <summary>

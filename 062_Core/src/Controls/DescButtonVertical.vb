@@ -9,6 +9,8 @@ Public Class DescButtonVertical
         White = 0
         Info = 1
         Negative = 2
+        ' Schema z navrhare 046 (frmSlevy).
+        Office2007Green = 3
     End Enum
 
     Public Event OnButtonclick()

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 
 ''' <summary>
 ''' Doklady uhrazene jednou platbou (bankovni polozkou, pokladnim dokladem ...): radky
-''' DOKLADY_Uhrady s ID_Platba a TypPlatby platby. Priradit doklad (OnAdd muze priradit zrusit)
+''' DOKLADY_Uhrady s ID_Uhrada a ID_Uhrada_Typ platby. Priradit doklad (OnAdd muze priradit zrusit)
 ''' zapise uhradu dokladu zadaneho cislem; prazdna castka je to, co dokladu zbyva uhradit.
 ''' Odebrat uhradu smaze.
 ''' </summary>
@@ -35,7 +35,7 @@ Public Class Synaptic_Doklady_Uhrady
         Using cn As SqlConnection = NETCore.Database.Connection
             Dim cm As New SqlCommand("SELECT U.ID, U.ID_Doklad, D.Cislo_Dokladu, D.VariabilniSymbol, K.Nazev AS Partner, U.Datum, U.Castka_Cizi AS Castka " &
                                      "FROM DOKLADY_Uhrady U LEFT JOIN DOKLADY D ON D.ID=U.ID_Doklad LEFT JOIN v_KONTAKTY_Nazev K ON K.ID=D.ID_Kontakt " &
-                                     "WHERE U.ID_Platba=@Platba AND U.TypPlatby=@Typ ORDER BY U.ID", cn)
+                                     "WHERE U.ID_Uhrada=@Platba AND U.ID_Uhrada_Typ=@Typ ORDER BY U.ID", cn)
             cm.Parameters.AddWithValue("@Platba", IDPlatba)
             cm.Parameters.AddWithValue("@Typ", CInt(Typ))
             dt.Load(cm.ExecuteReader)
@@ -47,13 +47,12 @@ Public Class Synaptic_Doklady_Uhrady
         Dim Cancel As Boolean = False
         RaiseEvent OnAdd(Cancel)
         If Cancel Then Exit Sub
-        Using f As New FrmUpravaZaznamu("Úhrada dokladu")
-            f.PridatText("Cislo_Dokladu", "Číslo dokladu", "")
-            f.PridatCislo("Castka", "Částka", 0, 2)
-            f.Kontrola = Function(d) If(IDDokladu(CStr(d.Hodnota("Cislo_Dokladu"))) > 0, "", "Doklad " & CStr(d.Hodnota("Cislo_Dokladu")) & " neexistuje.")
-            If Not f.Potvrdit() Then Exit Sub
-            Dim IDDoklad As Integer = IDDokladu(CStr(f.Hodnota("Cislo_Dokladu")))
-            Dim Castka As Double = CDbl(f.Hodnota("Castka"))
+        Dim p As New List(Of EditorZaznamu.Pole) From {New EditorZaznamu.Pole("Cislo_Dokladu", "Číslo dokladu"), New EditorZaznamu.Pole("Castka", "Částka", EditorZaznamu.TypPole.Cislo)}
+        Using f As New EditorZaznamu("Úhrada dokladu", p, New Dictionary(Of String, Object) From {{"Castka", 0}})
+            f.Kontrola = Function(d) If(IDDokladu(d.Hodnoty("Cislo_Dokladu") & "") > 0, "", "Doklad " & d.Hodnoty("Cislo_Dokladu") & " neexistuje.")
+            If f.ShowDialog() <> DialogResult.OK Then Exit Sub
+            Dim IDDoklad As Integer = IDDokladu(f.Hodnoty("Cislo_Dokladu") & "")
+            Dim Castka As Double = If(IsDBNull(f.Hodnoty("Castka")), 0, CDbl(f.Hodnoty("Castka")))
             If Castka = 0 Then Castka = NETCore.Doklady.UniversalController.Castka(IDDoklad).Castka_ZbyvaUhradit_Cizi
             Uhrady.Uhrada.Create(IDDoklad, iIDPlatba, iTyp, 1, iIDMena, Castka, Now, "", False, 1, False)
         End Using

@@ -1,42 +1,64 @@
 Imports System.Data.SqlClient
 
 Namespace Uhrady
-''' <summary>
-''' Úhrady dokladů (DOKLADY_Uhrady): seznam úhrad dokladu, nová úhrada platbou (banka,
-''' pokladna ...) a haléřové dorovnání. Po každé změně se stav úhrady dokladu (Je_Uhrazeno)
-''' spočte znovu z jeho úhrad.
-''' </summary>
-Public Class Uhrada
+
+    ''' <summary>Úhrady dokladů (DOKLADY_Uhrady).</summary>
+    Public Class Uhrada
+
+        ''' <summary>
+        ''' Zapíše úhradu načtenou importem. IsCizi: částka je v cizí měně dokladu. Reversed (obrácený import):
+        ''' částka se bere v cizí měně vždy.
+        ''' </summary>
+        Public Shared Function CreateByImport(ByVal IDDoklad As Integer, ByVal Castka As Double, ByVal Datum As Date, ByVal IsCizi As Boolean, ByVal Reversed As Boolean) As Integer
+            Dim Cizi As Boolean = IsCizi OrElse Reversed
+            Dim cmd As New SqlCommand("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka, Castka_Cizi, Castka_Uhrady) VALUES (@ID_Doklad, @Datum, @Castka, @Castka_Cizi, @Castka_Uhrady); SELECT SCOPE_IDENTITY()", Core.NETCore.Database.Connection)
+            Try
+                cmd.Parameters.AddWithValue("@ID_Doklad", IDDoklad)
+                cmd.Parameters.AddWithValue("@Datum", Datum)
+                cmd.Parameters.AddWithValue("@Castka", If(Cizi, 0, Castka))
+                cmd.Parameters.AddWithValue("@Castka_Cizi", If(Cizi, Castka, 0))
+                cmd.Parameters.AddWithValue("@Castka_Uhrady", Castka)
+                Return CInt(cmd.ExecuteScalar)
+            Finally
+                Core.NETCore.Database.Close(cmd)
+            End Try
+        End Function
+
+    
+    ''' <summary>
+    ''' Zapise uhradu dokladu IDDoklad platbou IDUhrada (napr. pokladnim dokladem) druhu Typ, formou
+    ''' uhrady IDFormaUhrady, v mene IDMena: Castka je v mene dokladu (Castka_Cizi), v zakladni mene
+    ''' je Castka * Kurz (Kurz pod 0 = 1). Vraci ID uhrady. Automaticky a Zauctovat ukladaji priznaky
+    ''' uhrady.
+    ''' </summary>
+    Public Shared Function Create(ByVal IDDoklad As Integer, ByVal IDUhrada As Integer, ByVal Typ As NETCore.Payments.Enums.PaymentDocTypes, ByVal IDFormaUhrady As Integer, ByVal IDMena As Integer, ByVal Castka As Double, ByVal Datum As Date, ByVal Poznamka As String, ByVal Automaticky As Boolean, ByVal Kurz As Double, ByVal Zauctovat As Boolean) As Integer
+        If Kurz < 0 Then Kurz = 1
+        Dim Cmd As New SqlCommand("INSERT INTO DOKLADY_Uhrady (ID_Doklad, ID_Uhrada, ID_Uhrada_Typ, ID_FormaUhrady, ID_Mena, Castka_Cizi, Castka, Kurz, Datum, Poznamka, Automaticky, Zauctovat, ID_Uzivatel) " &
+                                  "VALUES (@IDDoklad, @IDUhrada, @Typ, @IDFormaUhrady, @IDMena, @Castka, @CastkaZakladni, @Kurz, @Datum, @Poznamka, @Automaticky, @Zauctovat, @IDUzivatel); SELECT SCOPE_IDENTITY()", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@IDDoklad", IDDoklad)
+            Cmd.Parameters.AddWithValue("@IDUhrada", IDUhrada)
+            Cmd.Parameters.AddWithValue("@Typ", CInt(Typ))
+            Cmd.Parameters.AddWithValue("@IDFormaUhrady", IDFormaUhrady)
+            Cmd.Parameters.AddWithValue("@IDMena", IDMena)
+            Cmd.Parameters.AddWithValue("@Castka", Castka)
+            Cmd.Parameters.AddWithValue("@CastkaZakladni", Castka * Kurz)
+            Cmd.Parameters.AddWithValue("@Kurz", Kurz)
+            Cmd.Parameters.AddWithValue("@Datum", Datum)
+            Cmd.Parameters.AddWithValue("@Poznamka", Poznamka)
+            Cmd.Parameters.AddWithValue("@Automaticky", If(Automaticky, 1, 0))
+            Cmd.Parameters.AddWithValue("@Zauctovat", If(Zauctovat, 1, 0))
+            Cmd.Parameters.AddWithValue("@IDUzivatel", CurrentConnection.mdCurrent.User.ID)
+            Return CInt(Val(Cmd.ExecuteScalar & ""))
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
     ''' <summary>Otevře seznam úhrad dokladu.</summary>
     Public Shared Sub UHRADY_Show(ByVal IDDoklad As Integer)
         Dim f As New FrmSeznamUhrad(IDDoklad)
         NETCore.UserInterface.MainForm.GetNew.AddForm(f)
     End Sub
-
-    ''' <summary>
-    ''' Zapíše úhradu dokladu platbou IDPlatba typu TypPlatby (-1 bez platby): Castka v měně
-    ''' IDMena (Castka_Cizi), v domácí měně Castka krát Kurz (kurz do 0 je 1). Smer, Dotaz a
-    ''' Otevrit volající předávají; úhrada je vždy kladná částka ve směru dokladu. Vrací ID úhrady.
-    ''' </summary>
-    Public Shared Function Create(ByVal IDDoklad As Integer, ByVal IDPlatba As Integer, ByVal TypPlatby As NETCore.Payments.Enums.PaymentDocTypes, ByVal Smer As Integer, ByVal IDMena As Integer, ByVal Castka As Double, ByVal Datum As Date, ByVal Poznamka As String, ByVal Dotaz As Boolean, ByVal Kurz As Double, ByVal Otevrit As Boolean) As Integer
-        If Kurz <= 0 Then Kurz = 1
-        Dim ID As Integer
-        Using cn As SqlConnection = NETCore.Database.Connection
-            Dim cm As New SqlCommand("INSERT INTO DOKLADY_Uhrady (ID_Doklad, ID_Platba, TypPlatby, ID_Mena, Datum, Castka, Castka_Cizi, Poznamka) " &
-                                     "VALUES (@Doklad, @Platba, @Typ, @Mena, @Datum, @Castka, @Cizi, @Poznamka); SELECT SCOPE_IDENTITY()", cn)
-            cm.Parameters.AddWithValue("@Doklad", IDDoklad)
-            cm.Parameters.AddWithValue("@Platba", IDPlatba)
-            cm.Parameters.AddWithValue("@Typ", CInt(TypPlatby))
-            cm.Parameters.AddWithValue("@Mena", IDMena)
-            cm.Parameters.AddWithValue("@Datum", If(Datum = Nothing, Now, Datum))
-            cm.Parameters.AddWithValue("@Castka", Math.Round(Math.Abs(Castka) * Kurz, 2))
-            cm.Parameters.AddWithValue("@Cizi", Math.Round(Math.Abs(Castka), 2))
-            cm.Parameters.AddWithValue("@Poznamka", If(Poznamka, ""))
-            ID = CInt(cm.ExecuteScalar)
-        End Using
-        Prepocitat(IDDoklad)
-        Return ID
-    End Function
 
     ''' <summary>
     ''' Haléřové dorovnání: zbývá-li dokladu uhradit méně než 1 (a víc než nic), zapíše úhradu
@@ -70,4 +92,5 @@ Public Class Uhrada
         NETCore.Doklady.UniversalController.StavZavazku(IDDoklad) = NETCore.Doklady.UniversalController.StavyZavazku.Nic
     End Sub
 End Class
+
 End Namespace

@@ -2,10 +2,10 @@ Imports System.Data.SqlClient
 
 Namespace NETCore.Banka
 ''' <summary>
-''' Bankovni doklady (BANKA_Vypisy_Polozky): drzi rozhrani, ktere pri startu preda MapClasses
-''' (SetNew) a vraci ho (GetInterface); odstrani platbu.
+''' Bankovni doklady z jinych casti: drzi rozhrani casti Banka, ktere program pri startu preda.
 ''' </summary>
 Public Class BankovniDoklad
+
     Private Shared iInterface As IxlezaInterface_BankovniDoklad = Nothing
 
     Public Shared Sub SetNew(ByVal Value As IxlezaInterface_BankovniDoklad)

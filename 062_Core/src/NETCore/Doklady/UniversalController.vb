@@ -35,59 +35,62 @@ Public Class UniversalController
         VeZpracovani = 3
     End Enum
 
-    ''' <summary>Castka dokladu, uhrazeno a zbyva uhradit, v domaci a v cizi mene.</summary>
+
+    ''' <summary>Částky dokladu: celkem a uhrazeno v domácí a v cizí měně.</summary>
     Public Structure CastkaDokladu
-        Public IDMena As Integer
-        Public IDMenaCizi As Integer
         Public Castka As Double
         Public Castka_Cizi As Double
         Public Castka_Uhrazeno As Double
         Public Castka_Uhrazeno_Cizi As Double
+        Public IDMena As Integer
         Public Castka_ZbyvaUhradit As Double
         Public Castka_ZbyvaUhradit_Cizi As Double
         Public Uhrada As StavDokladu
+        Public IDMenaCizi As Integer
     End Structure
 
-    ''' <summary>
-    ''' Castka dokladu a jeho uhrady (DOKLADY_Uhrady). Zbyva je abs(castka) - abs(uhrazeno); pod
-    ''' setinu je doklad uhrazen, bez uhrad neuhrazen, jinak castecne uhrazen. Bez cizi meny
-    ''' (ID_Mena_Cizi prazdne) plati cizi castky i mena domaci.
-    ''' </summary>
+    ''' <summary>Částky dokladu (DOKLADY) a jeho úhrad (DOKLADY_Uhrady).</summary>
     Public Shared Function Castka(ByVal ID As Integer) As CastkaDokladu
-        Dim c As New CastkaDokladu With {.IDMena = -1, .IDMenaCizi = -1}
-        Dim dt As New DataTable
-        Using cn As SqlConnection = Database.Connection
-            Dim cm As New SqlCommand("SELECT D.ID_Mena, D.ID_Mena_Cizi, isnull(D.Castka,0) as Castka, D.Castka_Cizi, " &
-                "(SELECT isnull(sum(U.Castka),0) FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=D.ID) as Uhrazeno, " &
-                "(SELECT isnull(sum(U.Castka_Cizi),0) FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=D.ID) as Uhrazeno_Cizi " &
-                "FROM DOKLADY D WHERE D.ID=@ID", cn)
-            cm.Parameters.AddWithValue("@ID", ID)
-            dt.Load(cm.ExecuteReader)
-        End Using
-        If dt.Rows.Count = 0 Then Return c
-        Dim r As DataRow = dt.Rows(0)
-        c.IDMena = CInt(Val(r("ID_Mena") & ""))
-        c.Castka = CDbl(r("Castka"))
-        c.Castka_Uhrazeno = CDbl(r("Uhrazeno"))
-        If IsDBNull(r("ID_Mena_Cizi")) OrElse IsDBNull(r("Castka_Cizi")) Then
-            c.IDMenaCizi = c.IDMena
-            c.Castka_Cizi = c.Castka
-            c.Castka_Uhrazeno_Cizi = c.Castka_Uhrazeno
-        Else
-            c.IDMenaCizi = CInt(r("ID_Mena_Cizi"))
-            c.Castka_Cizi = CDbl(r("Castka_Cizi"))
-            c.Castka_Uhrazeno_Cizi = CDbl(r("Uhrazeno_Cizi"))
-        End If
-        c.Castka_ZbyvaUhradit = Math.Abs(c.Castka) - Math.Abs(c.Castka_Uhrazeno)
-        c.Castka_ZbyvaUhradit_Cizi = Math.Abs(c.Castka_Cizi) - Math.Abs(c.Castka_Uhrazeno_Cizi)
-        If Math.Abs(c.Castka_ZbyvaUhradit) < 0.01 Then
-            c.Uhrada = StavDokladu.Uhrazeno
-        ElseIf c.Castka_Uhrazeno = 0 Then
-            c.Uhrada = StavDokladu.Neuhrazeno
-        Else
-            c.Uhrada = StavDokladu.Castecne_uhrazeno
-        End If
-        Return c
+        Dim r As New CastkaDokladu
+        Dim Cmd As New SqlCommand("SELECT isnull(D.Castka,0) AS Castka, isnull(D.Castka_Cizi,0) AS Castka_Cizi, isnull(D.ID_Mena,0) AS ID_Mena, isnull(D.ID_Mena_Cizi,0) AS ID_Mena_Cizi, " &
+                                  "(SELECT isnull(sum(U.Castka),0) FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=D.ID) AS Uhrazeno, " &
+                                  "(SELECT isnull(sum(U.Castka_Cizi),0) FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=D.ID) AS Uhrazeno_Cizi FROM DOKLADY D WHERE D.ID=@ID", Database.Connection)
+        Cmd.Parameters.AddWithValue("@ID", ID)
+        Dim rd As SqlDataReader = Cmd.ExecuteReader
+        Try
+            If rd.Read Then
+                r.Castka = CDbl(rd("Castka"))
+                r.Castka_Cizi = CDbl(rd("Castka_Cizi"))
+                r.IDMena = CInt(rd("ID_Mena"))
+                r.IDMenaCizi = CInt(rd("ID_Mena_Cizi"))
+                r.Castka_Uhrazeno = CDbl(rd("Uhrazeno"))
+                r.Castka_Uhrazeno_Cizi = CDbl(rd("Uhrazeno_Cizi"))
+                r.Castka_ZbyvaUhradit = Math.Abs(r.Castka) - Math.Abs(r.Castka_Uhrazeno)
+                r.Castka_ZbyvaUhradit_Cizi = Math.Abs(r.Castka_Cizi) - Math.Abs(r.Castka_Uhrazeno_Cizi)
+                If r.IDMenaCizi = 0 Then r.Castka_ZbyvaUhradit_Cizi = r.Castka_ZbyvaUhradit
+                If Math.Abs(r.Castka_ZbyvaUhradit) < 0.01 Then
+                    r.Uhrada = StavDokladu.Uhrazeno
+                ElseIf r.Castka_Uhrazeno = 0 Then
+                    r.Uhrada = StavDokladu.Neuhrazeno
+                Else
+                    r.Uhrada = StavDokladu.Castecne_uhrazeno
+                End If
+            End If
+        Finally
+            Database.Close(rd, Cmd)
+        End Try
+        Return r
+    End Function
+
+    ''' <summary>Druh dokladu (DOKLADY.ID_DruhDokladu).</summary>
+    Public Shared Function Druh(ByVal ID As Integer) As Vydane.Enums.Druhy
+        Dim Cmd As New SqlCommand("SELECT isnull(ID_DruhDokladu, -1) FROM DOKLADY WHERE ID=@ID", Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@ID", ID)
+            Return CType(CInt(Val(Cmd.ExecuteScalar & "")), Vydane.Enums.Druhy)
+        Finally
+            Database.Close(Cmd)
+        End Try
     End Function
 
     ''' <summary>
@@ -114,10 +117,6 @@ Public Class UniversalController
         Return CInt(Val(Hodnota("ID_TypDokladu", ID) & ""))
     End Function
 
-    ''' <summary>Druh dokladu (DOKLADY.ID_DruhDokladu: 1 faktura, 8 dobropis ...).</summary>
-    Public Shared Function Druh(ByVal ID As Integer) As Integer
-        Return CInt(Val(Hodnota("ID_DruhDokladu", ID) & ""))
-    End Function
 
     ''' <summary>Partner dokladu (DOKLADY.ID_Kontakt); -1 bez partnera.</summary>
     Public Shared Function IDPartner(ByVal ID As Integer) As Integer

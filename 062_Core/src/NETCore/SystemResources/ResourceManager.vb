@@ -16,5 +16,13 @@ Public Class ResourceManager
             Return New List(Of Form)(Registered)
         End Get
     End Property
+
+    Public Shared ReadOnly Property OpenForms As List(Of Form)
+        Get
+            SyncLock Forms
+                Return New List(Of Form)(Forms)
+            End SyncLock
+        End Get
+    End Property
 End Class
 End Namespace

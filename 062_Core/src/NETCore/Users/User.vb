@@ -224,8 +224,17 @@ Public Class User
     ''' <summary>Sekce, pro ktere role urcuje, ktere zaznamy uzivatel vidi.</summary>
     Public Enum RoleSectionFilter
         Prevody_mezi_sklady = 1
-        PrehledZavazky = 2
-        PrehledPohledavky = 3
+        ' Sekce a volby, jak je jmenuje cast Partneri (046).
+        CRM_KonktaktyJednani = 2
+        Coll_Companies = 3
+        FilterBonusPoints = 4
+        Kontakty = 5
+        Partneri = 6
+        Provozovny = 7
+        ktCRM = 8
+        Licence = 9
+        PrehledZavazky = 10
+        PrehledPohledavky = 11
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -235,17 +244,72 @@ Public Class User
         Omezene_jen_vlastni = 2
         Omezeni_vlastni_nebo_sklad = 3
         Zakazano = 4
+        ' Volby, jak je jmenuje cast Partneri (046): vse = plny pristup, ostatni za volbami vyse.
+        AccessAll = Plny_pristup
+        AccessToEverything = Plny_pristup
+        Administrator = Plny_pristup
+        DataCentrala = Plny_pristup
+        NeoverovatPrideleneStredisko = Plny_pristup
+        NeoverovatVlastni = Plny_pristup
+        OverovatVse = Plny_pristup
+        VidiVse = Plny_pristup
+        Vse = Plny_pristup
+        AccesOwnerOffice = 5
+        AccessDepartment = 6
+        AccessDepartmentAndSubordinated = 7
+        AccessDepartmentOwned = 8
+        AccessDepartmentOwnedAndSubordinated = 9
+        AccessMyStore = 10
+        AccessMyStoreAndSubstores = 11
+        AccessOwnOnly = 12
+        AccessStoreAndSubstoresInStore = 13
+        DataStrediska = 14
+        DataStrediskaSPripojenymi = 15
+        DataVLastnich = 16
+        DenySection = Zakazano
+        IDRegionu = 18
+        IDStredisko = 19
+        IDStrediskoAcPripojena = 20
+        IDStrediskoCentra = 21
+        IDStrediskoCentraAcPripojena = 22
+        Oboreni = 23
+        OverovatVse_PripojenaStrediska = 24
+        OverovatVse_VlastniPripojenaStrediska = 25
+        OverovatVse_VlastniStredisko = 26
+        OwnAndConnectedStore = 27
+        OwnCustomers = 28
+        OwnStore = 29
+        PrihlaseneStredisko_ExtUser = 30
+        PrihlaseneStredisko_VsechnyVidi = 31
+        PSStoreAndConnectedStore = 32
+        PSStoreAndConnectedStore_2 = 33
+        Stredisko_ExtUser = 34
+        Stredisko_VsechnyVidi = 35
+        UzivateleStrediska = 36
+        UzivateleStrediskaSPripojenymi = 37
+        StrediskoSkupinaOwned = 38
+        StrediskoSkupina = 39
+        SameUser = 40
+        SameStredisko = 41
+        OwnStredisko = 42
+        Admin = Plny_pristup
         ''' <summary>Prehledy zavazku a pohledavek: ridici vidi vse; oblastni reditel doklady svych
         ''' partneru; vedouci strediska, spravce stredisek, poverena provozovna a pripojena strediska
         ''' doklady svych stredisek. Nic (a ostatni volby) se ridi nastavenim vsech stredisek.</summary>
         Nic = -1
-        Ridici = 5
-        OblastniReditel = 6
-        VedouciStrediska = 7
-        OvlastniSpravceStredisek = 8
-        PverenaProvozovna = 9
-        PripojenaStrediska = 10
+        Ridici = 43
+        OblastniReditel = 44
+        VedouciStrediska = 45
+        OvlastniSpravceStredisek = 46
+        PverenaProvozovna = 47
+        PripojenaStrediska = 48
     End Enum
+
+    ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>
+    Public Structure RolePriceViewInfo
+        Public HideSupplier As Boolean
+        Public HideBuyPrice As Boolean
+    End Structure
 
     ''' <summary>Role uzivatele (UZIVATELE.ID_Role); -1, kdyz nema zadnou.</summary>
     Public Shared Function IDRole(ByVal IDUser As Integer) As Integer
@@ -272,6 +336,24 @@ Public Class User
         Finally
             Database.Close(cm)
         End Try
+    End Function
+
+    ''' <summary>Co role uzivatele skryva v cenach; bez role nic.</summary>
+    Public Shared Function RolePriceView(ByVal IDUser As Integer) As RolePriceViewInfo
+        Dim r As New RolePriceViewInfo
+        Dim cm As New SqlCommand("SELECT R.HideSupplier, R.HideBuyPrice FROM UZIVATELE_Role R INNER JOIN UZIVATELE U ON U.ID_Role=R.ID WHERE U.ID=@ID", Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            cm.Parameters.AddWithValue("@ID", IDUser)
+            rd = cm.ExecuteReader
+            If rd.Read Then
+                r.HideSupplier = Val(rd("HideSupplier") & "") <> 0
+                r.HideBuyPrice = Val(rd("HideBuyPrice") & "") <> 0
+            End If
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Return r
     End Function
 
     ''' <summary>True, kdyz prihlaseny uzivatel vidi vsechna strediska (UZIVATELE.set_VsechnaStrediska=1).</summary>

@@ -13,6 +13,18 @@ Public Class Sklady
             Return Strediska.Stredisko.NazevZaznamu("SELECT Number, Name FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", "Name", ID, SCislem)
         End Get
     End Property
+    ''' <summary>Stredisko skladu (PROVOZOVNY_CIS_Sklady.ID_Stredisko); -1, kdyz neni.</summary>
+    Public Shared Function IDStredisko(ByVal IDSklad As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT ID_Stredisko FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDSklad)
+            Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
+            Return If(v > 0, v, -1)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
 
     ''' <summary>
     ''' Zobrazeni stavu skladu v katalogu (e-shop, TecDoc): hlavnim skladem je sklad aktualni relace.
@@ -30,6 +42,18 @@ Public Class Sklady
         Try
             cm.Parameters.AddWithValue("@ID", ID)
             Return CInt(cm.ExecuteScalar) > 0
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Hlavni sklad podskladu (jeho ID_Parent); hlavni sklad vrati sam sebe.</summary>
+    Public Shared Function IDHlavniSkladPodskladu(ByVal ID As Integer) As Integer
+        Dim cm As New SqlClient.SqlCommand("SELECT ID_Parent FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Dim Parent As Integer = CInt(Val(cm.ExecuteScalar & ""))
+            Return If(Parent > 0, Parent, ID)
         Finally
             Database.Close(cm)
         End Try

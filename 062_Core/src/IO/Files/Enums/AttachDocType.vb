@@ -21,5 +21,13 @@ Public Enum AttachDocType
     ZamProc = 35
     ''' <summary>Prilohy nakladoveho listu (DOPRAVA_NakladoveListy); seznam listu pocita prilohy druhu 9.</summary>
     AttachDoc_Dokument_NakladovyList = 9
+    ''' <summary>Prilohy a obrazky karty partnera (ImageViewPartner).</summary>
+    Partner = 10
+    ''' <summary>Obrazky osoby partnera (frmKartaOsoby).</summary>
+    cnt_dctPartner_KartaOsoby = 11
+    ''' <summary>Pokladni doklad (prijmovy i vydajovy; jejich seznamy ctou prilohy typu 7).</summary>
+    Prijmovy_pokladní_dokald = 7
+    PrijmovyDoklad = 7
+    VydajovyPokladni_doklad = 7
 End Enum
 End Namespace

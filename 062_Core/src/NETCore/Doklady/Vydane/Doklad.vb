@@ -4,6 +4,17 @@ Namespace NETCore.Doklady.Vydane
 ''' </summary>
 Public Class Doklad
 
+    Private Shared iInterface As IxlezaInterface_Doklady = Nothing
+
+    ''' <summary>Rozhrani casti Vydej, ktere program pri startu preda.</summary>
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Doklady)
+        iInterface = Value
+    End Sub
+
+    Public Shared Function GetNew() As IxlezaInterface_Doklady
+        Return iInterface
+    End Function
+
     ''' <summary>Doprava dokladu (DOKLADY.ID_Doprava); doklad bez dopravy nebo neexistujici da -1.</summary>
     Public Shared ReadOnly Property IDDoprava(ByVal ID As Integer) As Integer
         Get
@@ -17,5 +28,15 @@ Public Class Doklad
             End Try
         End Get
     End Property
+
+    Public Shared Function CisloDokladu(ByVal ID As Integer) As String
+        Dim cmd As New SqlCommand("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", Core.NETCore.Database.Connection)
+        Try
+            cmd.Parameters.AddWithValue("@ID", ID)
+            Return Trim(cmd.ExecuteScalar & "")
+        Finally
+            Core.NETCore.Database.Close(cmd)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -1,11 +1,20 @@
 Namespace NETCore.Payments.Enums
-''' <summary>Druh platby, kterou je doklad uhrazen (DOKLADY_Uhrady.TypPlatby).</summary>
+''' <summary>
+''' Druh uhrady (DOKLADY_Uhrady.ID_Uhrada_Typ): uhrady pokladnimi doklady jsou 2 (prijmovy) a 20
+''' (vydajovy), jak je ctou seznamy pokladnich dokladu.
+''' </summary>
 Public Enum PaymentDocTypes
-    ''' <summary>Úhrada zapsaná u dokladu bez platby (příjem úhrady).</summary>
+    ''' <summary>Prijmovy pokladni doklad (vydane zalohove platby).</summary>
+    VydaneZalohovePlatby = 2
+    Receipt = 2
+    ''' <summary>Vydajovy pokladni doklad (prijate zalohove platby).</summary>
+    PrijateZalohovePlatby = 20
+    Vydajovy = 20
+    ''' <summary>Uhrada zapsana u dokladu bez platby (prijem uhrady).</summary>
     Prijem = 1
-    ''' <summary>Platba z bankovního výpisu firmy (BANKA_Vypisy_Polozky).</summary>
-    FirmaBP = 2
-    ''' <summary>Haléřové vyrovnání.</summary>
-    Dorovnani = 3
+    ''' <summary>Platba z bankovniho vypisu firmy (BANKA_Vypisy_Polozky).</summary>
+    FirmaBP = 3
+    ''' <summary>Halerove vyrovnani.</summary>
+    Dorovnani = 4
 End Enum
 End Namespace

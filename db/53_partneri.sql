@@ -1,0 +1,442 @@
+-- 046 Partneri: the partner settings that Core's Partner reads and writes as SYSTEM_Kontakty
+-- columns (order modes, e-shop sync, specification, invoicing, default reports, price setting).
+ALTER TABLE SYSTEM_Kontakty ADD
+    AutoFinisherAggregateSplitByDeliveryAddress int NULL,
+    AutoFinisherAggregateSplitByTransport int NULL,
+    AutoFinisherCashDocOverloadBehavior int NULL,
+    AutoFinisherCashInvoiceOverloadBehavior int NULL,
+    AutoFinisherCorrectionItemsBehavior int NULL,
+    AutoFinisherCreditOverloadBehavior int NULL,
+    BonusPointsProfil int NULL,
+    BonusPointsType int NULL,
+    CustomOrderOption int NULL,
+    CustomOrderProfileID int NULL,
+    CustomOrder_BasicAllow int NULL,
+    CustomOrder_BasicIDAlternativeStock int NULL,
+    CustomOrder_BasicIDTransport int NULL,
+    CustomOrder_BasicTakeBO int NULL,
+    CustomOrder_IntradayAllow int NULL,
+    CustomOrder_IntradayIDAlternativeStock int NULL,
+    CustomOrder_IntradayIDTransport int NULL,
+    CustomOrder_IntradayTakeBO int NULL,
+    CustomOrder_PersonalFastAllow int NULL,
+    CustomOrder_PersonalFastIDAlternativeStock int NULL,
+    CustomOrder_PersonalFastTakeBO int NULL,
+    CustomOrder_StockAllow int NULL,
+    CustomOrder_StockIDAlternativeStock int NULL,
+    CustomOrder_StockIDTransport int NULL,
+    CustomOrder_StockTakeBO int NULL,
+    CustomOrder_StockProducentAllow int NULL,
+    CustomOrder_StockProducentIDAlternativeStock int NULL,
+    CustomOrder_StockProducentIDTransport int NULL,
+    CustomOrder_StockProducentTakeBO int NULL,
+    ExcludeAutoFinisher int NULL,
+    ExtID nvarchar(max) NULL,
+    ExtIDUse int NULL,
+    JeDodavatel int NULL,
+    Osloveni nvarchar(max) NULL,
+    PaymentTypeCorrection int NULL,
+    PlatceDPH int NULL,
+    PredkontaceByPartner nvarchar(max) NULL,
+    PredkontaceUse int NULL,
+    PriceListExportXMLConfig nvarchar(max) NULL,
+    Refakturace int NULL,
+    RefakturaceProcenta float NULL,
+    RequireDeliveryConfirmation int NULL,
+    SPECConfiguration int NULL,
+    SPECDOCLineEnabled int NULL,
+    SPECDOCLineNumber int NULL,
+    SPECVATBase float NULL,
+    SPECVATEnabled int NULL,
+    SPECVATReduced float NULL,
+    SYNCChargePercent_Merged float NULL,
+    SYNCChargePercent_Separate float NULL,
+    SYNCEnabled int NULL,
+    SYNCLogin nvarchar(max) NULL,
+    SYNCPwd nvarchar(max) NULL,
+    SkupinaObjednavek int NULL,
+    VariableSymbol nvarchar(max) NULL,
+    DefaultReport_Faktury int NULL,
+    DefaultReport_Paragony int NULL,
+    DefaultReport_Dobropisy int NULL,
+    DefaultReport_Vydejky int NULL,
+    DefaultReport_OrdersToSupplier int NULL,
+    ID_Prijemce int NULL,
+    OnlineWS int NULL,
+    OnlineWSType int NULL,
+    OnlineWSUpdateOFFLine int NULL,
+    UsePrefixResolution int NULL,
+    UseBrandResolution int NULL,
+    NavyseniNakupniCenyProcenta float NULL,
+    EDIAvailability int NULL,
+    EDIAutomatedOrderEnabled int NULL,
+    EDIDontUseMinicross int NULL,
+    EDIPercentCharge float NULL,
+    EDISendCustomInfo int NULL,
+    EDISupplierWSType int NULL,
+    EDIUseStrediskoLogin int NULL,
+    EDIUseSupplierInternalCode int NULL,
+    Eshop_EnableChildRegistration int NULL,
+    Eshop_IndividualZamykaniUctu int NULL,
+    Eshop_IndividualZamykaniUctu_PocetHledani int NULL,
+    Eshop_ViewBonusInfo int NULL,
+    Eshop_ViewDiscount int NULL,
+    Eshop_ViewInvoices int NULL,
+    Eshop_ViewMechanicalItemsDetail int NULL,
+    Eshop_ViewOrders int NULL,
+    Eshop_ViewSellInfo int NULL,
+    Eshop_ZablokovatDenniSlevy int NULL,
+    Eshop_ZobrazitCislaSkupin int NULL,
+    Eshop_ZpetneListyRights int NULL,
+    ViewTypeStock int NULL,
+    TecRMI int NULL,
+    Subshop int NULL,
+    Mechanic int NULL,
+    LAXIMO int NULL,
+    ID_Zavedl int NULL,
+    Datum_Zavedeni datetime NULL,
+    Price_GlobalPricing int NULL,
+    Eshop_IDProvozovna int NULL,
+    Eshop_IDSklad int NULL,
+    ICDPH nvarchar(20) NULL,
+    Eshop_Login nvarchar(100) NULL,
+    Eshop_Heslo nvarchar(100) NULL,
+    StandardDeliveryTakeBO int NULL,
+    ReturnDays int NULL,
+    MergeWarehouseTo int NULL,
+    HideWhsOnEshop int NULL,
+    DeliveryTermHours int NULL,
+    DeliveryTermDays int NULL,
+    EDIDefaultImportType int NULL,
+    BonusovySystem_IndividualniHodnota int NULL,
+    BonusovySystem_BodovaHodnotaFaktura float NULL,
+    BonusovySystem_BodovaHodnotaDobropis float NULL,
+    BarCode_NeplatneZnaky_Pocatek int NULL,
+    BarCode_NeplatneZnaky_Konec int NULL,
+    CenovaSkupina int NULL,
+    ID_Area int NULL,
+    Price_CustomerMode int NULL,
+    ID_Mena int NULL,
+    ID_MenaCenik int NULL
+GO
+
+-- Warnings shown on a partner's card (Add_Vystraha, ctlVystraha; Partner.get_MaVystrahy).
+CREATE TABLE SYSTEM_Kontakty_Vystrahy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    Vystraha nvarchar(max) NULL,
+    Deleted int NULL,
+    DeletedDate datetime NULL,
+    DeletedIDUzivatel int NULL
+)
+GO
+
+-- A partner's phones, e-mails and other contacts (AX_Kontakty_Telefony; Partner.AddKontakt;
+-- TypKontaktuID 424: e-shop e-mail, Core's Partneri.Email).
+CREATE TABLE SYSTEM_Kontakty_SeznamKontaktu (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    KontaktID int NULL,
+    TypKontaktuID int NULL,
+    ObsahKontaktu nvarchar(255) NULL,
+    ObsahKontaktu_Unicode nvarchar(255) NULL,
+    Popis nvarchar(255) NULL,
+    TypO int NULL,
+    TypA int NULL,
+    TypT int NULL
+)
+GO
+
+-- Code lists of the partner card: order groups, credit ratings, ordering profiles.
+CREATE TABLE SYSTEM_Kontakty_SkupinyObjednavek (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_CIS_Bonita (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    Popis nvarchar(255) NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_Settings_Profiles (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ProfileName nvarchar(80) NULL
+)
+GO
+
+-- Items added to a partner's documents automatically (sctlAutomatickePolozky).
+CREATE TABLE SYSTEM_Kontakty_AutomatickePolozky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    ID_Produkt int NULL,
+    Mnozstvi float NULL,
+    Popis nvarchar(255) NULL
+)
+GO
+
+-- Product groups linked to a partner (ctlMeziskupinySpojeni).
+CREATE TABLE SKLAD_MeziskupinySpojeni (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    ID_Skupina int NULL
+)
+GO
+
+-- Numbered texts (Translator.LocalizedString), per language.
+CREATE TABLE GLOBAL_LocalizedStrings (
+    ID int NOT NULL,
+    Lang nvarchar(10) NULL,
+    Text nvarchar(max) NULL
+)
+GO
+
+-- User roles: what a role hides in prices and what it sees in each section (User.RoleOption).
+ALTER TABLE UZIVATELE ADD ID_Role int NULL
+GO
+
+CREATE TABLE UZIVATELE_Role (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    Popis nvarchar(255) NULL,
+    HideSupplier int NULL,
+    HideBuyPrice int NULL
+)
+GO
+
+CREATE TABLE UZIVATELE_Role_Sekce (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Role int NULL,
+    ID_Sekce int NULL,
+    ID_Volba int NULL
+)
+GO
+
+-- A supplier's delivery times (ctlDeliveryTimes; 038 SettingForIxlezaWeb.GetDeliveryTimes).
+CREATE TABLE DELIVERY_Times (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDTyp int NULL,
+    IDStredisko int NULL,
+    IDDodavatel int NULL,
+    TimeFromHour int NULL,
+    TimeFromMinute int NULL,
+    DeliveryHour int NULL,
+    DeliveryMinute int NULL
+)
+GO
+
+-- A supplier's price lists: standard, price-portal (EP) and original-parts (OE) lists.
+CREATE TABLE SYSTEM_Kontakty_Cenik (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    Cizi_Kod nvarchar(100) NULL,
+    Cizi_Nazev nvarchar(255) NULL,
+    Cizi_vyrobni_cislo nvarchar(100) NULL,
+    Znacka nvarchar(100) NULL,
+    Prefix nvarchar(50) NULL,
+    Cena float NULL,
+    MinMnozstvi float NULL,
+    Datum datetime NULL,
+    Datum_Akt datetime NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_CenikEP (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    Cizi_Kod nvarchar(100) NULL,
+    Cizi_Nazev nvarchar(255) NULL,
+    Cizi_vyrobni_cislo nvarchar(100) NULL,
+    Znacka nvarchar(100) NULL,
+    Prefix nvarchar(50) NULL,
+    Cena float NULL,
+    ID_Mena int NULL,
+    Mena nvarchar(10) NULL,
+    MinMnozstvi float NULL,
+    Datum datetime NULL,
+    Datum_Akt datetime NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_CenikOE (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Partner int NULL,
+    OENumber nvarchar(100) NULL,
+    OEBrand nvarchar(100) NULL,
+    OEName nvarchar(255) NULL,
+    BuyPrice float NULL,
+    SellPrice float NULL,
+    SortGroup nvarchar(100) NULL,
+    SortSubgroup nvarchar(100) NULL,
+    SortSortiment nvarchar(100) NULL,
+    DateCreated datetime NULL,
+    DateUpdated datetime NULL
+)
+GO
+
+-- Minicross: a supplier's code (with brand and prefix) for one of our products.
+CREATE TABLE SYSTEM_Kontakty_Cross (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    ID_Produkt int NULL,
+    Cizi_Kod nvarchar(100) NULL,
+    Cizi_Nazev nvarchar(255) NULL,
+    Cizi_Vyrobni nvarchar(100) NULL,
+    Znacka nvarchar(100) NULL,
+    Prefix nvarchar(50) NULL,
+    Is_True int NULL,
+    UnitPerPackage float NULL,
+    BarCode nvarchar(100) NULL,
+    IDUserCreated int NULL,
+    DateCreated datetime NULL,
+    IDUserUpdated int NULL,
+    DateUpdated datetime NULL
+)
+GO
+
+-- A supplier's stock by its own codes (StavySkladu), matched to products through the minicross.
+CREATE TABLE SYSTEM_Kontakty_Dodavatele_StavSkladu (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Partner int NULL,
+    ID_Produkt int NULL,
+    Kod_Zbozi nvarchar(100) NULL,
+    Znacka nvarchar(100) NULL,
+    Prefix nvarchar(50) NULL,
+    MJ_Skladem float NULL,
+    Pobocka nvarchar(100) NULL,
+    IDPobocka int NULL,
+    DatumAktualizace datetime NULL,
+    Datum_FTP datetime NULL
+)
+GO
+
+ALTER TABLE SKLAD_Produkty ADD Price_PevnaNakupni float NULL
+GO
+
+-- Import sessions (ImportSessions: who imported which file, when, with what result; frmPrehledImportu).
+CREATE TABLE IMPORT_Sessions (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(255) NULL,
+    Popis nvarchar(max) NULL,
+    Soubor nvarchar(500) NULL,
+    ID_Uzivatel int NULL,
+    DatumZahajeni datetime NULL,
+    DatumUkonceni datetime NULL,
+    Vysledek nvarchar(max) NULL
+)
+GO
+
+-- Bonus points: points credited to a partner and points used (ID_Document -1: entered by hand),
+-- and the bonus profiles with their brands.
+CREATE TABLE SYSTEM_Kontakty_BonusPoints (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Partner int NULL,
+    Points float NULL,
+    Date datetime NULL,
+    InfoText nvarchar(150) NULL,
+    UserID int NULL,
+    ID_Document int NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_BonusPointsUsing (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Partner int NULL,
+    Points float NULL,
+    Date datetime NULL,
+    InfoText nvarchar(150) NULL,
+    UserID int NULL,
+    ID_Document int NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_BonusPointsProfiles (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Name nvarchar(100) NULL,
+    ValidFrom datetime NULL,
+    ValidTo datetime NULL
+)
+GO
+
+CREATE TABLE SYSTEM_Kontakty_BonusPointsProfiles_Brands (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Profile int NULL,
+    BrandName nvarchar(100) NULL
+)
+GO
+
+-- Price levels and price areas (regional price lists) that partners are assigned to.
+CREATE TABLE GLOBAL_CenoveHladiny (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    Rabat_Procenta float NULL,
+    SlevaProcenta float NULL,
+    Referencni int NULL
+)
+GO
+
+CREATE TABLE GLOBAL_PriceAreas (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL
+)
+GO
+
+-- Minimum and maximum stock of a stock card (SkladoveKarty.Karta).
+ALTER TABLE SKLAD_Karty ADD
+    MJ_Minimum float NULL,
+    MJ_Maximum float NULL
+GO
+
+-- What a partner is sent with issued documents (VD_) and delivery notes (DL_).
+CREATE TABLE SYSTEM_KONTAKTY_Emailing (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDKontakt int NULL,
+    VD_SendPDF int NULL,
+    VD_SendIxlezaXML int NULL,
+    VD_SendItems int NULL,
+    VD_ItemsExportType int NULL,
+    VD_EmailRecipients nvarchar(500) NULL,
+    VD_SendApsi int NULL,
+    DL_SendPDF int NULL,
+    DL_SendIxlezaXML int NULL,
+    DL_SendItems int NULL,
+    DL_ItemsExportType int NULL,
+    DL_EmailRecipients nvarchar(500) NULL,
+    DL_SendApsi int NULL
+)
+GO
+
+-- A competitor's prices by its own code and brand (Konkurence.Cenik).
+CREATE TABLE SYSTEM_Kontakty_Konkurence_Cenik (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Kontakt int NULL,
+    Kod nvarchar(100) NULL,
+    Znacka nvarchar(100) NULL,
+    Cena float NULL,
+    Datum datetime NULL
+)
+GO
+
+-- Dial requests to the telephone exchange (PBX.UI.RequestDialNumber; its helper server dials).
+CREATE TABLE PHONE_DialRequests (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Line int NULL,
+    Number nvarchar(100) NULL,
+    ID_Partner int NULL,
+    ID_Uzivatel int NULL,
+    Datum datetime NULL
+)
+GO
+
+-- IP addresses the e-shop refuses (Eshop.BlackList; ctlShopVisits).
+CREATE TABLE SHOP_BlackList (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IPAdresa nvarchar(50) NULL,
+    Datum datetime NULL
+)
+GO
+
+-- A product card's price lock (Produkt.Price_LockedCen; price imports skip locked cards).
+ALTER TABLE SKLAD_Produkty ADD Price_Locked int NULL
+GO
