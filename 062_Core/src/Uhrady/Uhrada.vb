@@ -49,11 +49,14 @@ Namespace Uhrady
             Cmd.Parameters.AddWithValue("@Automaticky", If(Automaticky, 1, 0))
             Cmd.Parameters.AddWithValue("@Zauctovat", If(Zauctovat, 1, 0))
             Cmd.Parameters.AddWithValue("@IDUzivatel", CurrentConnection.mdCurrent.User.ID)
-            Return CInt(Val(Cmd.ExecuteScalar & ""))
+            Dim ID As Integer = CInt(Val(Cmd.ExecuteScalar & ""))
+            Prepocitat(IDDoklad)
+            Return ID
         Finally
             NETCore.Database.Close(Cmd)
         End Try
     End Function
+
     ''' <summary>Otevře seznam úhrad dokladu.</summary>
     Public Shared Sub UHRADY_Show(ByVal IDDoklad As Integer)
         Dim f As New FrmSeznamUhrad(IDDoklad)
