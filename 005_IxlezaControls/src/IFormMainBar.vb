@@ -883,6 +883,7 @@ Public Class IFormMainBar
         StartMonth = CurrentMonth
         CurrentYear = ThisYear
         Month = LastMonth
+        ThisMonth = CurrentMonth
         ' Names the parts' designers store: no preset range (0), or the ranges above.
         None = 0
         srNone = 0
@@ -908,7 +909,6 @@ Public Class IFormMainBar
         [Next] = LastDay
         ' Vsechny zaznamy: editory data se nenastavuji.
         VsechnyZaznamy = 0
-        ThisMonth = CurrentMonth
         LAST_MONTH = LastMonth
         CurrentMonthStart = CurrentMonth
         MesicVcera = LastMonth

@@ -62,7 +62,7 @@ Public Class frmAddPrikaz
 
                 IDPartner = NETCore.Doklady.UniversalController.IDPartner(iID)
                 Castka = NETCore.Doklady.UniversalController.Castka(iID)
-                BU = NETCore.Partneri.Partner.BankovniUcet(IDPartner, Castka.IDMenaCizi)
+                BU = NETCore.Partneri.Partner.BankovniUcetProPlatbu(IDPartner, Castka.IDMenaCizi)
 
                 ' Adds an empty row first. Its cells are filled below.
                 Row = tbl.Rows.Add

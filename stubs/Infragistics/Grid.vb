@@ -418,6 +418,7 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Class UltraGridBand
         Public Property CardSettings As New CardSettings
         Public Property AutoPreviewMaxLines As Integer
+        Public Property AutoPreviewIndentation As Integer
         Public Property AutoPreviewEnabled As Boolean
         Public Property AutoPreviewField As String = ""
         Public Property Indentation As Integer

@@ -9,6 +9,7 @@ Namespace Enums
         [New] = _New
         Insert_New_Row = _New
         Update = _Edit
+        AddNew = _New
         ' Names the parts' forms use for the same two modes.
         Add = 1
         AddMode = 1

@@ -49,11 +49,51 @@ Namespace Uhrady
             Cmd.Parameters.AddWithValue("@Automaticky", If(Automaticky, 1, 0))
             Cmd.Parameters.AddWithValue("@Zauctovat", If(Zauctovat, 1, 0))
             Cmd.Parameters.AddWithValue("@IDUzivatel", CurrentConnection.mdCurrent.User.ID)
-            Return CInt(Val(Cmd.ExecuteScalar & ""))
+            Dim ID As Integer = CInt(Val(Cmd.ExecuteScalar & ""))
+            Prepocitat(IDDoklad)
+            Return ID
         Finally
             NETCore.Database.Close(Cmd)
         End Try
     End Function
+
+    ''' <summary>Otevře seznam úhrad dokladu.</summary>
+    Public Shared Sub UHRADY_Show(ByVal IDDoklad As Integer)
+        Dim f As New FrmSeznamUhrad(IDDoklad)
+        NETCore.UserInterface.MainForm.GetNew.AddForm(f)
+    End Sub
+
+    ''' <summary>
+    ''' Haléřové dorovnání: zbývá-li dokladu uhradit méně než 1 (a víc než nic), zapíše úhradu
+    ''' zbytku, takže doklad je uhrazen.
+    ''' </summary>
+    Public Shared Sub Dorovnat(ByVal IDDoklad As Integer)
+        Dim c As NETCore.Doklady.UniversalController.CastkaDokladu = NETCore.Doklady.UniversalController.Castka(IDDoklad)
+        If c.Castka_ZbyvaUhradit_Cizi >= 0.005 AndAlso c.Castka_ZbyvaUhradit_Cizi < 1 Then
+            Dim Kurz As Double = If(c.Castka_Cizi <> 0, c.Castka / c.Castka_Cizi, 1)
+            Create(IDDoklad, -1, NETCore.Payments.Enums.PaymentDocTypes.Dorovnani, 1, c.IDMenaCizi, c.Castka_ZbyvaUhradit_Cizi, Now, "Haléřové vyrovnání", False, Kurz, False)
+        End If
+    End Sub
+
+    ''' <summary>Smaže úhradu a spočte znovu stav úhrady jejího dokladu.</summary>
+    Public Shared Sub Delete(ByVal IDUhrada As Integer)
+        Dim IDDoklad As Integer
+        Using cn As SqlConnection = NETCore.Database.Connection
+            Dim cm As New SqlCommand("SELECT ID_Doklad FROM DOKLADY_Uhrady WHERE ID=@ID", cn)
+            cm.Parameters.AddWithValue("@ID", IDUhrada)
+            IDDoklad = CInt(Val(cm.ExecuteScalar & ""))
+            cm.CommandText = "DELETE FROM DOKLADY_Uhrady WHERE ID=@ID"
+            cm.ExecuteNonQuery()
+        End Using
+        If IDDoklad > 0 Then Prepocitat(IDDoklad)
+    End Sub
+
+    ''' <summary>Stav úhrady dokladu (Je_Uhrazeno) podle jeho úhrad; doklad ve zpracování zůstává.</summary>
+    Private Shared Sub Prepocitat(ByVal IDDoklad As Integer)
+        If NETCore.Doklady.UniversalController.StavZavazku(IDDoklad) = NETCore.Doklady.UniversalController.StavyZavazku.VeZpracovani AndAlso
+           NETCore.Doklady.UniversalController.Castka(IDDoklad).Uhrada <> NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno Then Exit Sub
+        NETCore.Doklady.UniversalController.StavZavazku(IDDoklad) = NETCore.Doklady.UniversalController.StavyZavazku.Nic
+    End Sub
 End Class
 
 End Namespace

@@ -1,3 +1,5 @@
+Imports System.Data.SqlClient
+
 Namespace NETCore.Banka
 ''' <summary>
 ''' Bankovni doklady z jinych casti: drzi rozhrani casti Banka, ktere program pri startu preda.
@@ -16,5 +18,12 @@ Public Class BankovniDoklad
         End Get
     End Property
 
+    Public Shared Sub Delete(ByVal ID As Integer)
+        Using cn As SqlConnection = Database.Connection
+            Dim cm As New SqlCommand("DELETE FROM BANKA_Vypisy_Polozky WHERE ID=@ID", cn)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        End Using
+    End Sub
 End Class
 End Namespace

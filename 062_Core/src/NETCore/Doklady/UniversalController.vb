@@ -19,6 +19,23 @@ Public Class UniversalController
         Ixleza.Controls.UI.MsgboxTranslated("Doklad typu '" & Typ & "' nelze otevřít: část programu, která jej vede, není k dispozici.", MsgBoxStyle.Exclamation, Nothing, "")
     End Sub
 
+    ''' <summary>Stav uhrady dokladu (DOKLADY.Je_Uhrazeno).</summary>
+    Public Enum StavDokladu
+        Neuhrazeno = 0
+        Uhrazeno = 1
+        Castecne_uhrazeno = 2
+        ''' <summary>K dokladu je vytvoren prikaz k uhrade.</summary>
+        Ve_zpracovani = 3
+    End Enum
+
+    ''' <summary>Zpracovani zavazku: ve zpracovani (je k nemu prikaz) nebo ne.</summary>
+    Public Enum StavyZavazku
+        Nic = 0
+        NeniVeZpracovani = 0
+        VeZpracovani = 3
+    End Enum
+
+
     ''' <summary>Částky dokladu: celkem a uhrazeno v domácí a v cizí měně.</summary>
     Public Structure CastkaDokladu
         Public Castka As Double
@@ -26,6 +43,9 @@ Public Class UniversalController
         Public Castka_Uhrazeno As Double
         Public Castka_Uhrazeno_Cizi As Double
         Public IDMena As Integer
+        Public Castka_ZbyvaUhradit As Double
+        Public Castka_ZbyvaUhradit_Cizi As Double
+        Public Uhrada As StavDokladu
         Public IDMenaCizi As Integer
     End Structure
 
@@ -45,6 +65,16 @@ Public Class UniversalController
                 r.IDMenaCizi = CInt(rd("ID_Mena_Cizi"))
                 r.Castka_Uhrazeno = CDbl(rd("Uhrazeno"))
                 r.Castka_Uhrazeno_Cizi = CDbl(rd("Uhrazeno_Cizi"))
+                r.Castka_ZbyvaUhradit = Math.Abs(r.Castka) - Math.Abs(r.Castka_Uhrazeno)
+                r.Castka_ZbyvaUhradit_Cizi = Math.Abs(r.Castka_Cizi) - Math.Abs(r.Castka_Uhrazeno_Cizi)
+                If r.IDMenaCizi = 0 Then r.Castka_ZbyvaUhradit_Cizi = r.Castka_ZbyvaUhradit
+                If Math.Abs(r.Castka_ZbyvaUhradit) < 0.01 Then
+                    r.Uhrada = StavDokladu.Uhrazeno
+                ElseIf r.Castka_Uhrazeno = 0 Then
+                    r.Uhrada = StavDokladu.Neuhrazeno
+                Else
+                    r.Uhrada = StavDokladu.Castecne_uhrazeno
+                End If
             End If
         Finally
             Database.Close(rd, Cmd)
@@ -61,6 +91,51 @@ Public Class UniversalController
         Finally
             Database.Close(Cmd)
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Zavazek ve zpracovani ma Je_Uhrazeno 3. Zruseni zpracovani vrati Je_Uhrazeno stav uhrady
+    ''' podle jeho uhrad (Castka).
+    ''' </summary>
+    Public Shared Property StavZavazku(ByVal ID As Integer) As StavyZavazku
+        Get
+            Return If(Val(Hodnota("Je_Uhrazeno", ID) & "") = StavDokladu.Ve_zpracovani, StavyZavazku.VeZpracovani, StavyZavazku.Nic)
+        End Get
+        Set(ByVal value As StavyZavazku)
+            Dim Stav As Integer = If(value = StavyZavazku.VeZpracovani, CInt(StavDokladu.Ve_zpracovani), CInt(Castka(ID).Uhrada))
+            Using cn As SqlConnection = Database.Connection
+                Dim cm As New SqlCommand("UPDATE DOKLADY SET Je_Uhrazeno=@Stav WHERE ID=@ID", cn)
+                cm.Parameters.AddWithValue("@Stav", Stav)
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            End Using
+        End Set
+    End Property
+
+    ''' <summary>Typ dokladu (DOKLADY.ID_TypDokladu: 1 prijaty, 2 vydany ...).</summary>
+    Public Shared Function Typ(ByVal ID As Integer) As Integer
+        Return CInt(Val(Hodnota("ID_TypDokladu", ID) & ""))
+    End Function
+
+
+    ''' <summary>Partner dokladu (DOKLADY.ID_Kontakt); -1 bez partnera.</summary>
+    Public Shared Function IDPartner(ByVal ID As Integer) As Integer
+        Dim v As Object = Hodnota("ID_Kontakt", ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
+    End Function
+
+    ''' <summary>Cislo dokladu.</summary>
+    Public Shared Function Cislo(ByVal ID As Integer) As String
+        Return Hodnota("Cislo_Dokladu", ID) & ""
+    End Function
+
+    Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
+        Using cn As SqlConnection = Database.Connection
+            Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM DOKLADY WHERE ID=@ID", cn)
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        End Using
     End Function
 
 End Class

@@ -100,6 +100,82 @@ Public Class Partner
         End Get
     End Property
 
+
+    ''' <summary>Bankovni ucet partnera (SYSTEM_Kontakty_CislaUctu).</summary>
+    Public Structure BankovniUcetPartnera
+        Public ID As Integer
+        Public IDKontakt As Integer
+        Public Ucet_Predcisli As String
+        Public Ucet_Cislo As String
+        Public KodBanky As String
+        Public IBAN As String
+        Public IDMena As Integer
+        Public JeHlavni As Boolean
+        Public JeOvereny As Boolean
+        Public JeUzamcen As Boolean
+    End Structure
+
+    ''' <summary>Ucet partnera podle ID uctu; neznamy ucet ma ID -1.</summary>
+    Public Shared Function BankovniUcetInfo(ByVal IDUcet As Integer) As BankovniUcetPartnera
+        Return UcetPartnera("SELECT * FROM SYSTEM_Kontakty_CislaUctu WHERE ID=@A", IDUcet, 0)
+    End Function
+
+    ''' <summary>
+    ''' Ucet partnera pro platby v dane mene, hlavni prvni; neni-li v te mene zadny, hlavni ucet
+    ''' partnera. ID -1, kdyz partner zadny ucet nema.
+    ''' </summary>
+    Public Shared Function BankovniUcetProPlatbu(ByVal IDKontakt As Integer, ByVal IDMena As Integer) As BankovniUcetPartnera
+        Return UcetPartnera("SELECT * FROM SYSTEM_Kontakty_CislaUctu WHERE KontaktID=@A ORDER BY CASE WHEN ID_Mena=@B THEN 0 ELSE 1 END, isnull(Je_Hlavni,0) DESC, ID", IDKontakt, IDMena)
+    End Function
+
+    Private Shared Function UcetPartnera(ByVal Sql As String, ByVal A As Integer, ByVal B As Integer) As BankovniUcetPartnera
+        Dim u As New BankovniUcetPartnera With {.ID = -1, .IDKontakt = -1, .Ucet_Predcisli = "", .Ucet_Cislo = "", .KodBanky = "", .IBAN = "", .IDMena = -1}
+        Dim dt As New DataTable
+        Using cn As SqlClient.SqlConnection = Database.Connection
+            Dim cm As New SqlClient.SqlCommand(Sql, cn)
+            cm.Parameters.AddWithValue("@A", A)
+            cm.Parameters.AddWithValue("@B", B)
+            dt.Load(cm.ExecuteReader)
+        End Using
+        If dt.Rows.Count = 0 Then Return u
+        Dim r As DataRow = dt.Rows(0)
+        u.ID = CInt(r("ID"))
+        u.IDKontakt = CInt(Val(r("KontaktID") & ""))
+        u.Ucet_Predcisli = Trim(r("CisloUctu_Predcisli") & "")
+        u.Ucet_Cislo = Trim(r("CisloUctu_Text") & "")
+        u.KodBanky = Trim(r("CisloUctu_KodBanky") & "")
+        u.IBAN = Trim(r("IBAN") & "")
+        u.IDMena = CInt(Val(r("ID_Mena") & ""))
+        u.JeHlavni = Val(r("Je_Hlavni") & "") = 1
+        u.JeOvereny = Val(r("Je_Overeny") & "") = 1
+        u.JeUzamcen = Val(r("Je_Podepsany") & "") = 1
+        Return u
+    End Function
+
+    ''' <summary>
+    ''' Partner, jehoz ucet (predcisli-cislo/kod banky, jen cislice) nebo IBAN odpovida textu podle
+    ''' metody hledani; -1, kdyz zadny.
+    ''' </summary>
+    Public Shared Function SearchByBankAccount(ByVal Ucet As String, ByVal Metoda As Core.Enums.MetodaHledani) As Integer
+        Dim Cisla As String = Utils.UtilsString.ExtractNumbers(Ucet)
+        If Cisla.Length = 0 Then Return -1
+        Dim Vzor As String
+        Select Case Metoda
+            Case Core.Enums.MetodaHledani.Zacina : Vzor = Cisla & "%"
+            Case Core.Enums.MetodaHledani.Konci : Vzor = "%" & Cisla
+            Case Core.Enums.MetodaHledani.Presne : Vzor = Cisla
+            Case Else : Vzor = "%" & Cisla & "%"
+        End Select
+        Using cn As SqlClient.SqlConnection = Database.Connection
+            Dim cm As New SqlClient.SqlCommand("SELECT TOP 1 KontaktID FROM SYSTEM_Kontakty_CislaUctu " &
+                "WHERE isnull(CisloUctu_Predcisli,'') + isnull(CisloUctu_Text,'') + isnull(CisloUctu_KodBanky,'') LIKE @V " &
+                "OR replace(isnull(IBAN,''),' ','') LIKE @V ORDER BY isnull(Je_Hlavni,0) DESC, ID", cn)
+            cm.Parameters.AddWithValue("@V", Vzor)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
+        End Using
+    End Function
 #Region "Nastaveni partnera (sloupce SYSTEM_Kontakty)"
     ''' <summary>Hodnota sloupce Sloupec partnera ID (Nothing, kdyz partner neni nebo hodnota chybi).</summary>
     Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
@@ -813,6 +889,8 @@ Public Class Partner
         Public Adresa_Ulice As String
         Public Adresa_Mesto As String
         Public IDCurrency As Integer
+        Public NazevFirmy As String
+        Public Adesa_PSC As String
     End Structure
 
     ''' <summary>Mena partnera (SYSTEM_Kontakty.ID_Mena); -1, kdyz nema zadnou.</summary>
@@ -826,8 +904,8 @@ Public Class Partner
     ''' Neexistujici partner da prazdne udaje.
     ''' </summary>
     Public Shared Function PartnerInfo(ByVal ID As Integer, ByVal IDCurrency As Integer) As PartnerData
-        Dim r As New PartnerData With {.ID = ID, .Nazev = "", .nums_ICO = "", .Adresa_Ulice = "", .Adresa_Mesto = "", .IDCurrency = IDCurrency}
-        Dim cm As New SqlCommand("SELECT NazevFirmy, ICO, Ulice, Mesto, ID_Mena FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
+        Dim r As New PartnerData With {.ID = ID, .Nazev = "", .nums_ICO = "", .Adresa_Ulice = "", .Adresa_Mesto = "", .IDCurrency = IDCurrency, .NazevFirmy = "", .Adesa_PSC = ""}
+        Dim cm As New SqlCommand("SELECT NazevFirmy, ICO, Ulice, Mesto, PSC, ID_Mena FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
         Dim rd As SqlDataReader = Nothing
         Try
             cm.Parameters.AddWithValue("@ID", ID)
@@ -837,6 +915,8 @@ Public Class Partner
                 r.nums_ICO = Trim(rd("ICO") & "")
                 r.Adresa_Ulice = Trim(rd("Ulice") & "")
                 r.Adresa_Mesto = Trim(rd("Mesto") & "")
+                r.NazevFirmy = r.Nazev
+                r.Adesa_PSC = Trim(rd("PSC") & "")
                 If IDCurrency < 1 Then r.IDCurrency = CInt(Val(rd("ID_Mena") & ""))
             End If
         Finally

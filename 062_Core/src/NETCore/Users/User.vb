@@ -233,6 +233,8 @@ Public Class User
         Provozovny = 7
         ktCRM = 8
         Licence = 9
+        PrehledZavazky = 10
+        PrehledPohledavky = 11
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -291,6 +293,16 @@ Public Class User
         SameStredisko = 41
         OwnStredisko = 42
         Admin = Plny_pristup
+        ''' <summary>Prehledy zavazku a pohledavek: ridici vidi vse; oblastni reditel doklady svych
+        ''' partneru; vedouci strediska, spravce stredisek, poverena provozovna a pripojena strediska
+        ''' doklady svych stredisek. Nic (a ostatni volby) se ridi nastavenim vsech stredisek.</summary>
+        Nic = -1
+        Ridici = 43
+        OblastniReditel = 44
+        VedouciStrediska = 45
+        OvlastniSpravceStredisek = 46
+        PverenaProvozovna = 47
+        PripojenaStrediska = 48
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

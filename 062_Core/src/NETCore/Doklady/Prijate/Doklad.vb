@@ -14,5 +14,10 @@ Public Class Doklad
             Return iInterface
         End Get
     End Property
+
+    ''' <summary>Dodavatel (partner) prijateho dokladu; -1 bez partnera.</summary>
+    Public Shared Function IDDodavatel(ByVal IDDoklad As Integer) As Integer
+        Return UniversalController.IDPartner(IDDoklad)
+    End Function
 End Class
 End Namespace

@@ -35,6 +35,7 @@ Namespace NETCore.Doklady.Vydane.Enums
         PrijataPlatba = 4
         ApplikacniList = 5
         Factoring = 15559
+        dobropisc = 8
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
@@ -45,6 +46,7 @@ Namespace NETCore.Doklady.Vydane.Enums
         _VF_FA = 2
         Prijate = 1
         Vydane = 2
+        Dobropisy = 2
     End Enum
 
     ''' <summary>Vychozi tiskopisy vydanych dokladu (NETCore.Documents.Settings.Printing.IDBaseReport).</summary>

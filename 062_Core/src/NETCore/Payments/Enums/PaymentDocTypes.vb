@@ -10,5 +10,11 @@ Public Enum PaymentDocTypes
     ''' <summary>Vydajovy pokladni doklad (prijate zalohove platby).</summary>
     PrijateZalohovePlatby = 20
     Vydajovy = 20
+    ''' <summary>Uhrada zapsana u dokladu bez platby (prijem uhrady).</summary>
+    Prijem = 1
+    ''' <summary>Platba z bankovniho vypisu firmy (BANKA_Vypisy_Polozky).</summary>
+    FirmaBP = 3
+    ''' <summary>Halerove vyrovnani.</summary>
+    Dorovnani = 4
 End Enum
 End Namespace

@@ -1,0 +1,300 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' 045 Banka on the SQL Server stand-in: a partner with a bank account, a received invoice (a
+''' liability) and an issued invoice (a receivable) of yesterday; the liability and receivable lists
+''' (ZAVAZKY_SEZNAM, ZAVAZKY_SEZNAM_PLATIT, POHLEDAVKY_SEZNAM on Zavazky; the accounting ones on
+''' frmDRListAccounting), a payment order listed (BANK_PRIKAZY) and exported in the CitiBank
+''' format that 045 writes itself, and a statement file imported.
+''' </summary>
+<Collection("Start")>
+Public Class BankaTests
+    Implements IDisposable
+
+    Private ReadOnly Made As New List(Of String)
+    Private ReadOnly Partner, Zavazek, Pohledavka, Ucet As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        Partner = Insert("SYSTEM_Kontakty", "INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu) VALUES (N'Dodavatel Banka', 0)")
+        Insert("SYSTEM_Kontakty_CislaUctu", "INSERT INTO SYSTEM_Kontakty_CislaUctu (KontaktID, CisloUctu_Predcisli, CisloUctu_Text, CisloUctu_KodBanky, ID_Mena, Je_Hlavni) VALUES (" & Partner & ", N'19', N'2000145399', N'0800', 1, 1)")
+        Ucet = Insert("GLOBAL_BankovniUcty", "INSERT INTO GLOBAL_BankovniUcty (ID_Provozovna, ID_Stredisko, ID_Mena, Banka_Text, CisloUctu_Text, CisloUctu_KodBanky, Je_Hlavni, Je_Platny) VALUES (1, 1, 1, N'Citibank', N'2501234567', N'2600', 1, 1)")
+        Zavazek = Doklad(1, "FP045-1", 1210)
+        Pohledavka = Doklad(2, "FV045-1", 605)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")")
+        Value("DELETE FROM BANKA_Vypisy_Polozky WHERE ID_Vypis IN (SELECT ID FROM BANKA_Vypisy WHERE CisloUctu LIKE '%2501234567%')")
+        Value("DELETE FROM BANKA_Vypisy WHERE CisloUctu LIKE '%2501234567%'")
+        For Each s In Made
+            Value(s)
+        Next
+        For Each f In Application.OpenForms.Cast(Of Form).ToList
+            If f.GetType.Assembly Is GetType(IxleZa.Banka.Zavazky).Assembly Then f.Dispose()
+        Next
+    End Sub
+
+#Region "Helpers"
+    ''' <summary>Inserts a row that Dispose removes again.</summary>
+    Private Function Insert(Table As String, Sql As String) As Integer
+        Dim ID = CInt(Value(Sql & "; SELECT SCOPE_IDENTITY()"))
+        Made.Insert(0, "DELETE FROM " & Table & " WHERE ID=" & ID)
+        Return ID
+    End Function
+
+    ''' <summary>An invoice (kind 1) of yesterday, due in ten days, of type 1 (received) or 2 (issued), in CZK.</summary>
+    Private Function Doklad(Typ As Integer, Cislo As String, Castka As Double) As Integer
+        Return Insert("DOKLADY", "INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, Datum_Splatnost, Cislo_Dokladu, ID_Kontakt, ID_Stredisko, ID_Mena, Castka, VariabilniSymbol) " &
+                      "VALUES (" & Typ & ", 1, dateadd(day, -1, getdate()), dateadd(day, 10, getdate()), N'" & Cislo & "', " & Partner & ", 1, 1, " & Castka & ", N'" & Cislo.Substring(5) & "045')")
+    End Function
+
+    Private Shared Sub WaitFor(Done As Func(Of Boolean))
+        Dim Until = Now.AddSeconds(60)
+        Do Until Done() OrElse Now > Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(Done())
+    End Sub
+
+    Private Shared Function Cisla(Grid As UltraGrid) As List(Of String)
+        Return Enumerable.Range(0, Grid.Rows.Count).Select(Function(i) CStr(Grid.Rows(i).Cells("Cislo_Dokladu").Value & "")).ToList
+    End Function
+
+    ''' <summary>Shows the form as the main window's AddForm does and waits until its grid Grd holds the row with Cislo.</summary>
+    Private Shared Function Otevrit(f As Form, Cislo As String) As UltraGrid
+        f.Show()
+        Dim Grid = Find(Of UltraGrid)(f, "Grd")
+        WaitFor(Function() Cisla(Grid).Contains(Cislo))
+        Return Grid
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub ZavazkyAPohledavky()
+        ' ZAVAZKY_SEZNAM: liabilities only, shown negative.
+        Dim Grid = Otevrit(New IxleZa.Banka.frmZavazky, "FP045-1")
+        Assert.DoesNotContain("FV045-1", Cisla(Grid))
+        Dim Radek = Grid.Rows(Cisla(Grid).IndexOf("FP045-1"))
+        Assert.Equal(-1210.0, CDbl(Radek.Cells("Zbyva").Value))
+        ' POHLEDAVKY_SEZNAM: receivables only.
+        Grid = Otevrit(New IxleZa.Banka.frmPohledavky, "FV045-1")
+        Assert.DoesNotContain("FP045-1", Cisla(Grid))
+        ' ZAVAZKY_SEZNAM_PLATIT: what is left to pay.
+        Otevrit(New IxleZa.Banka.frmZavazkyPlatit, "FP045-1")
+    End Sub
+
+    <Fact>
+    Public Sub VedouciStrediskaVidiJenSveStredisko()
+        ' A user who otherwise sees every centre (set_VsechnaStrediska), but whose role lets him see
+        ' the liabilities of his centre only (Vedoucí střediska), does not see another centre's.
+        Dim Role = Insert("UZIVATELE_Role", "INSERT INTO UZIVATELE_Role (Nazev) VALUES (N'Vedoucí 045')")
+        Insert("UZIVATELE_Role_Sekce", "INSERT INTO UZIVATELE_Role_Sekce (ID_Role, ID_Sekce, ID_Volba) VALUES (" & Role & ", " & CInt(Core.NETCore.Users.User.RoleSectionFilter.PrehledZavazky) & ", " & CInt(Core.NETCore.Users.User.RoleSectionOption.VedouciStrediska) & ")")
+        Dim Jina = Doklad(1, "FP045-3", 300)
+        Value("UPDATE DOKLADY SET ID_Stredisko=2 WHERE ID=@ID", Jina)
+        Dim Puvodni = Value("SELECT ID_Role FROM UZIVATELE WHERE ID=1")
+        Dim Vsechna = Value("SELECT set_VsechnaStrediska FROM UZIVATELE WHERE ID=1")
+        Value("UPDATE UZIVATELE SET ID_Role=@ID, set_VsechnaStrediska=1 WHERE ID=1", Role)
+        Try
+            Dim Grid = Otevrit(New IxleZa.Banka.frmZavazky, "FP045-1")
+            Assert.DoesNotContain("FP045-3", Cisla(Grid))
+        Finally
+            Value("UPDATE UZIVATELE SET ID_Role=" & If(IsDBNull(Puvodni), "NULL", CStr(Puvodni)) & ", set_VsechnaStrediska=" & If(IsDBNull(Vsechna), "NULL", CStr(Vsechna)) & " WHERE ID=1")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UcetniPrehledy()
+        ' ZAVAZKY_SEZNAM_UCETNI and POHLEDAVKY_SEZNAM_UCETNI.
+        Dim Grid = Otevrit(New IxleZa.Banka.frmDRListAccounting(IxleZa.Banka.frmDRListAccounting.TypSeznamu.Zavazky), "FP045-1")
+        Assert.DoesNotContain("FV045-1", Cisla(Grid))
+        Grid = Otevrit(New IxleZa.Banka.frmDRListAccounting(IxleZa.Banka.frmDRListAccounting.TypSeznamu.Pohledavky), "FV045-1")
+        Assert.DoesNotContain("FP045-1", Cisla(Grid))
+    End Sub
+
+    <Fact>
+    Public Sub UhrazenyZavazekZListuMizi()
+        ' A payment of the whole amount leaves nothing to pay: the document is paid and drops out.
+        Core.Uhrady.Uhrada.Create(Zavazek, -1, Core.NETCore.Payments.Enums.PaymentDocTypes.Prijem, 1, 1, 1209.6, Now, "", False, 1, False)
+        Dim c = Core.NETCore.Doklady.UniversalController.Castka(Zavazek)
+        Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Castecne_uhrazeno, c.Uhrada)
+        ' The rounding difference is settled (Dorovnat_HalVyrov).
+        Core.Uhrady.Uhrada.Dorovnat(Zavazek)
+        Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(Zavazek).Uhrada)
+        Assert.Equal(1, CInt(Value("SELECT Je_Uhrazeno FROM DOKLADY WHERE ID=@ID", Zavazek)))
+        Doklad(1, "FP045-2", 100)
+        Dim Grid = Otevrit(New IxleZa.Banka.frmZavazky, "FP045-2")
+        Assert.DoesNotContain("FP045-1", Cisla(Grid))
+    End Sub
+    ''' <summary>An order from the firm's account paying the liability to the partner's account.</summary>
+    Private Function Prikaz() As Integer
+        Dim ID = Insert("BANKA_Prikazy", "INSERT INTO BANKA_Prikazy (Datum, Datum_Splatnost, ID_Vytvoril, ID_Ucet, Ucet, Banka, Poznamka) VALUES (getdate(), getdate(), 1, " & Ucet & ", N'2501234567/2600', N'Citibank', N'P045')")
+        Made.Insert(0, "DELETE FROM BANKA_Prikazy_Polozky WHERE ID_Prikaz=" & ID)
+        Value("INSERT INTO BANKA_Prikazy_Polozky (ID_Prikaz, ID_Kontakt, ID_Doklad, Cil_Ucet_Predcisli, Cil_Ucet_Cislo, Cil_Ucet_KodBanky, Castka, ID_Mena, Mena, VariabilniSymbol, KonstantniSymbol, SpecifickySymbol, ZpravaPrijemci) " &
+              "VALUES (" & ID & ", " & Partner & ", " & Zavazek & ", N'19', N'2000145399', N'0800', 1210, 1, N'CZK', N'1045', N'0308', N'', N'Dodavatel Banka')")
+        Return ID
+    End Function
+
+    <Fact>
+    Public Sub PrikazyKUhrade()
+        ' BANK_PRIKAZY: the order is listed with its total; Odstranit removes it with its items.
+        Dim ID = Prikaz()
+        Dim f As New IxleZa.Banka.SeznamPrikazu
+        f.Show()
+        Dim Grid = Find(Of UltraGrid)(f, "Grd")
+        WaitFor(Function() Enumerable.Range(0, Grid.Rows.Count).Any(Function(i) CInt(Grid.Rows(i).Cells("ID").Value) = ID))
+        Dim Radek = Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID)
+        Assert.Equal(1210.0, CDbl(Radek.Cells("Castka").Value))
+        Assert.Equal("CZK", Radek.Cells("Mena").Value & "")
+        Radek.Selected = True
+        Grid.ActiveRow = Radek
+        Application.DoEvents()
+        FindAll(Of ToolStrip)(f).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = "Odstranit").PerformClick()
+        Application.DoEvents()
+        Assert.Null(Value("SELECT ID FROM BANKA_Prikazy WHERE ID=@ID", ID))
+        Assert.Null(Value("SELECT ID FROM BANKA_Prikazy_Polozky WHERE ID_Prikaz=@ID", ID))
+    End Sub
+
+    <Fact>
+    Public Sub ExportPrikazuCitiBank()
+        ' The order exported in the CitiBank format that 045 writes (ixtavik.CityBank), read back.
+        Dim ID = Prikaz()
+        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-" & ID) & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(Slozka)
+        Try
+            Using f As New IxleZa.Banka.FrmExportPrikazu(ID)
+                f.Show()
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(f, "Cbo_Format").SelectedIndex = 1
+                Find(Of Control)(f, "TxtUmisteni").Text = Slozka
+                Find(Of Infragistics.Win.Misc.UltraButton)(f, "BtnOK").PerformClick()
+            End Using
+            Dim Soubor = IO.Directory.GetFiles(Slozka).Single
+            Assert.StartsWith("LCY-91036608-" & Date.Today.ToString("yyyyMMdd"), IO.Path.GetFileName(Soubor))
+            Dim Radky = IO.File.ReadAllLines(Soubor)
+            Assert.Contains("""2000145399""", Radky.Single(Function(r) r.StartsWith("1,")))
+            ' The totals line is the file's second record, with the sum of the orders.
+            Assert.Equal("9,""002"",1210.00", Radky.Last)
+        Finally
+            IO.Directory.Delete(Slozka, True)
+        End Try
+    End Sub
+
+    Private Shared Function FindAll(Of T As Control)(c As Control) As IEnumerable(Of T)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) FindAll(Of T)(x).Concat(If(TypeOf x Is T, {DirectCast(x, T)}, {})))
+    End Function
+
+    ''' <summary>
+    ''' A CitiBank CZ statement (csv, version 0) as the parser reads it: 15 header fields (account,
+    ''' name, period, balances, numbers of debit and credit items), then 45 fields an item.
+    ''' </summary>
+    Private Shared Function Vypis(Soubor As String) As String
+        Dim Dnes = Date.Today.ToString("ddMMyyyy")
+        Dim Hlavicka = {"H", "2501234567", "Firma", "1", Dnes, Dnes, "", "", "", "", "10000", "1", "8790", "0", "8790"}
+        Dim Polozka(44) As String
+        For i = 0 To 44 : Polozka(i) = "" : Next
+        Polozka(0) = "P" : Polozka(1) = "1" : Polozka(2) = "2501234567" : Polozka(3) = "P045" : Polozka(4) = "R0451234"
+        Polozka(5) = Dnes : Polozka(6) = "1210" : Polozka(7) = "1" : Polozka(8) = "19" : Polozka(9) = "2000145399" : Polozka(10) = "0800"
+        Polozka(11) = "308" : Polozka(12) = "1045" : Polozka(13) = "0" : Polozka(14) = "Dodavatel Banka" : Polozka(37) = "1210"
+        IO.File.WriteAllText(Soubor, String.Join(",", Hlavicka.Concat(Polozka).Select(Function(v) """" & v & """")) & vbCrLf)
+        Return Soubor
+    End Function
+
+    <Fact>
+    Public Sub ImportVypisu()
+        ' The bank document interface's import (FrmImport, the folder of the setting) hands the
+        ' file to the wizard, which reads it with the chosen bank's format, checks and saves it and
+        ' archives the file; the payment is matched to the partner whose account paid it.
+        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-import") & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(Slozka)
+        Vypis(Slozka & "vypis.csv")
+        Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100045001")
+        Value("INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (100045001, N'" & Slozka & "')")
+        Core.NETCore.Banka.BankovniDoklad.SetNew(IxleZa.Banka.PCLBankovniDoklady.GetInterface)
+        ' The bank's dates are read as the Czech system reads them.
+        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+        Try
+            Core.NETCore.Banka.BankovniDoklad.GetInterface.Import()
+            Dim Import = Application.OpenForms.OfType(Of IxleZa.Banka.FrmImport).Last
+            Assert.Equal("vypis.csv", Find(Of ListView)(Import, "LstFiles").Items(0).Text)
+            Find(Of Button)(Import, "BtnAll").PerformClick()
+            Find(Of Button)(Import, "BtnStart").PerformClick()
+            Dim Wizard = Application.OpenForms.OfType(Of IxleZa.Banka.ImportWizard).Last
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Wizard, "CboFiltr").SelectedIndex = 0
+            For Krok = 1 To 3
+                Find(Of Button)(Wizard, "BtnFwd").PerformClick()
+                Application.DoEvents()
+            Next
+            Assert.Equal(Partner, CInt(Value("SELECT ID_Kontakt FROM BANKA_Vypisy_Polozky WHERE RefCisloiBanky='R0451234'")))
+            Assert.Equal(-1210.0, CDbl(Value("SELECT Castka FROM BANKA_Vypisy_Polozky WHERE RefCisloiBanky='R0451234'")))
+            Assert.Equal(1, CInt(Value("SELECT ID_Mena FROM BANKA_Vypisy WHERE CisloUctu='2501234567'")))
+            Assert.True(IO.File.Exists(Slozka & "2501234567_CitiBank_CZ_csv_ver0" & IO.Path.DirectorySeparatorChar & "vypis.csv"))
+            ' The same statement again: its item is already there and is not imported twice.
+            Dim Znovu As New IxleZa.Banka.Vypis(Vypis(Slozka & "znovu.csv"), IxleZa.Banka.e_Banky.CitiBank_CZ_csv_ver0)
+            Znovu.SaveToDB()
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM BANKA_Vypisy_Polozky WHERE RefCisloiBanky='R0451234'")))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Kultura
+            Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100045001")
+            IO.Directory.Delete(Slozka, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PlatbaZVypisuUhradiDoklad()
+        ' The imported payment opened as a bank document (BankovniDoklad, as MapClasses hands it
+        ' 045's interface) and matched to the liability by its number: the liability is paid.
+        Core.NETCore.Banka.BankovniDoklad.SetNew(IxleZa.Banka.PCLBankovniDoklady.GetInterface)
+        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-platba.csv"))
+        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+        ' Forms open inside the main window (the user's setting), as AddForm shows them here.
+        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        Try
+            Dim V As New IxleZa.Banka.Vypis(Soubor, IxleZa.Banka.e_Banky.CitiBank_CZ_csv_ver0)
+            V.SaveToDB()
+            Dim Platba = CInt(Value("SELECT ID FROM BANKA_Vypisy_Polozky WHERE RefCisloiBanky='R0451234'"))
+            Core.NETCore.Banka.BankovniDoklad.GetInterface.Open(Platba)
+            Dim F = Application.OpenForms.OfType(Of IxleZa.Banka.FrmPlatba).Last
+            Dim Uhrady = Find(Of Core.Synaptic_Doklady_Uhrady)(F, "Synaptic_Doklady_Uhrady1")
+            WithDialog(Sub() Find(Of Button)(Uhrady, "BtnPridat").PerformClick(),
+                       Sub(d)
+                           Find(Of TextBox)(d, "Cislo_Dokladu").Text = "FP045-1"
+                           Find(Of Button)(d, "BtnOK").PerformClick()
+                       End Sub)
+            Assert.Equal(Zavazek, CInt(Value("SELECT ID_Doklad FROM DOKLADY_Uhrady WHERE ID_Uhrada=@ID", Platba)))
+            Assert.Equal(1210.0, CDbl(Value("SELECT Castka_Cizi FROM DOKLADY_Uhrady WHERE ID_Uhrada=@ID", Platba)))
+            Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(Zavazek).Uhrada)
+            Assert.Equal(1, Find(Of UltraGrid)(Uhrady, "Grd").Rows.Count)
+        Finally
+            Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
+            Threading.Thread.CurrentThread.CurrentCulture = Kultura
+            IO.File.Delete(Soubor)
+        End Try
+    End Sub
+
+    ''' <summary>Runs Action, which opens the edit dialog modally; Fill gets the open dialog.</summary>
+    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.EditorZaznamu))
+        Dim Done As Boolean = False
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Done Then Return
+                                      Dim Dlg = Application.OpenForms.OfType(Of Core.EditorZaznamu).LastOrDefault()
+                                      If Dlg Is Nothing OrElse Not Dlg.Visible Then Return
+                                      Done = True
+                                      Fill(Dlg)
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+        Assert.True(Done)
+    End Sub
+End Class
