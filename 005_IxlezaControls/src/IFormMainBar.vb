@@ -913,6 +913,9 @@ Public Class IFormMainBar
         CurrentMonthStart = CurrentMonth
         MesicVcera = LastMonth
         Prev_Quarter = LastCompleteQuarter
+        ' Statistiky (041): vlastni interval (editory data se nenastavuji), mesic.
+        Interval = 0
+        Mesic = LastMonth
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -63,4 +63,7 @@ Public Enum SearchOptions
     StartText = StartWith
     NotSet = StartWith
     NoOption = StartWith
+    Note = StartWith
+    Internal = StartWith
+    CodeAndDes = StartWith
 End Enum

@@ -501,7 +501,7 @@ Public Class Synaptic_Grafy
     ''' Only the date parts of DateStart and DateEnd are used. Their times are replaced with
     ''' 00:00:01 and 23:59:59.
     ''' </summary>
-    Private Sub UpdateDate(ByVal DateStart As DateTime, ByVal DateEnd As DateTime)
+    Private Sub UpdateDate(ByVal DateStart As Date, ByVal DateEnd As Date)
         pn_Progress.Visible = True
         LblProgress.Text = "Spouštění dotazu..."
         Application.DoEvents()

@@ -100,7 +100,7 @@ Public Class frmAC_BrandsToPartners
         DoEvents()
 
         ' Show task
-        UI.TaskShow(Nothing, "Srovnání vývoje obratu zákazníků", "Probíhá vytváření statistiky...", "Probíhá vytváření statistiky 'Srovnání vývoje obratu zákazníků'")
+        NETCore.UserInterface.UI.TaskShow(Nothing, "Srovnání vývoje obratu zákazníků", "Probíhá vytváření statistiky...", "Probíhá vytváření statistiky 'Srovnání vývoje obratu zákazníků'")
 
         ' Construct query
         Try
@@ -224,7 +224,7 @@ Public Class frmAC_BrandsToPartners
         End Try
 
         ' Hide task
-        UI.TaskHide()
+        NETCore.UserInterface.UI.TaskHide()
         DoEvents()
 
         ' Enable main window tasks

@@ -388,8 +388,8 @@ Public Class frmAC_Partners
 
         e.Layout.Override.AllowRowFiltering = Infragistics.Win.DefaultableBoolean.True
         e.Layout.Override.HeaderClickAction = HeaderClickAction.SortMulti
-        e.Layout.Override.ExpansionIndicator = ShowExpansionIndicator.CheckOnExpand
-        e.Layout.Override.CellClickAction = CellClickAction.RowSelect
+        e.Layout.Override.ExpansionIndicator = UltraWinGrid.ShowExpansionIndicator.CheckOnExpand
+        e.Layout.Override.CellClickAction = UltraWinGrid.CellClickAction.RowSelect
         e.Layout.ViewStyleBand = ViewStyleBand.OutlookGroupBy
 
 

@@ -295,6 +295,52 @@ Namespace Infragistics.Win.UltraWinChart
             End Using
         End Sub
 
+        Public Event DataItemOver As Global.Infragistics.UltraChart.Shared.Events.ChartDataEventHandler
+        Public Event DataItemOut As Global.Infragistics.UltraChart.Shared.Events.ChartDataEventHandler
+        Public Event ChartDataClicked As Global.Infragistics.UltraChart.Shared.Events.ChartDataEventHandler
+        Private _over As Global.Infragistics.UltraChart.Shared.Events.ChartDataEventArgs
+
+        ''' <summary>The drawn point within 6 pixels of p (row label, column name, value), or Nothing.</summary>
+        Private Function PointAt(p As Point) As Global.Infragistics.UltraChart.Shared.Events.ChartDataEventArgs
+            Dim Points = Series()
+            Dim dt As DataTable = TryCast(iDataSource, DataTable)
+            If dt Is Nothing AndAlso TypeOf iDataSource Is DataView Then dt = DirectCast(iDataSource, DataView).Table
+            If Points.Count = 0 OrElse dt Is Nothing Then Return Nothing
+            Dim Names = dt.Columns.Cast(Of DataColumn).Where(Function(c) c.DataType IsNot GetType(String)).Select(Function(c) c.ColumnName).ToList
+            Dim Max As Double = Math.Max(1, Points.SelectMany(Function(x) x.Value).DefaultIfEmpty(0).Max)
+            Dim Top As Integer = If(TitleTop.Visible AndAlso TitleTop.Text.Length > 0, Font.Height + 8, 4)
+            Dim Area As New Rectangle(4, Top, Math.Max(1, Width - 8), Math.Max(1, Height - Top - 4))
+            Dim StepX As Single = CSng(Area.Width / Math.Max(1, Points.Count - 1))
+            For i As Integer = 0 To Points.Count - 1
+                For s As Integer = 0 To Points(i).Value.Length - 1
+                    Dim y As Single = CSng(Area.Bottom - Points(i).Value(s) / Max * Area.Height)
+                    If Math.Abs(Area.Left + StepX * i - p.X) <= 6 AndAlso Math.Abs(y - p.Y) <= 6 Then
+                        Return New Global.Infragistics.UltraChart.Shared.Events.ChartDataEventArgs(Points(i).Key, Names(s), Points(i).Value(s))
+                    End If
+                Next
+            Next
+            Return Nothing
+        End Function
+
+        Protected Overrides Sub OnMouseMove(e As System.Windows.Forms.MouseEventArgs)
+            MyBase.OnMouseMove(e)
+            Dim Hit = PointAt(e.Location)
+            If _over IsNot Nothing AndAlso (Hit Is Nothing OrElse Hit.RowLabel <> _over.RowLabel OrElse Hit.ColumnLabel <> _over.ColumnLabel) Then
+                RaiseEvent DataItemOut(Me, _over)
+                _over = Nothing
+            End If
+            If Hit IsNot Nothing AndAlso _over Is Nothing Then
+                _over = Hit
+                RaiseEvent DataItemOver(Me, Hit)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnMouseClick(e As System.Windows.Forms.MouseEventArgs)
+            MyBase.OnMouseClick(e)
+            Dim Hit = PointAt(e.Location)
+            If Hit IsNot Nothing Then RaiseEvent ChartDataClicked(Me, Hit)
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

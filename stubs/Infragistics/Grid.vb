@@ -1530,6 +1530,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event BeforeSelectChange As EventHandler(Of BeforeSelectChangeEventArgs)
         Public Event AfterRowRegionScroll As EventHandler(Of RowScrollRegionEventArgs)
         Public Event MouseEnterElement As EventHandler(Of UIElementEventArgs)
+        ''' <summary>Raised when the user starts dragging selected rows; no drag starts here, so it is not raised.</summary>
+        Public Event SelectionDrag As CancelEventHandler
 
         Private ReadOnly _rowMap As New Dictionary(Of DataGridViewRow, UltraGridRow)
         ''' <summary>

@@ -1,0 +1,104 @@
+' Stand-in for Infragistics (Infragistics.Win.UltraWinScrollBar.UltraScrollBar,
+' Infragistics.Win.UltraWinEditors.UltraColorPicker, Infragistics.UltraChart.Shared.Events): the
+' scroll bar and colour editor that 041's chart settings panel holds, and the chart's data point
+' events. Written from what the project's files call.
+Imports System.Drawing
+Imports System.Windows.Forms
+
+Namespace Infragistics.Win.UltraWinScrollBar
+    Public Enum ScrollBarArrowStyle
+        [Default] = 0 : None : BothAtLeftTop : BothAtRightBottom : SeparateAtEnds
+    End Enum
+
+    ''' <summary>The scroll bar's settings; they act on the Windows Forms scroll bar that holds them.</summary>
+    Public Class ScrollBarInfo
+        Private ReadOnly _bar As ScrollBar
+        Friend Sub New(bar As ScrollBar)
+            _bar = bar
+        End Sub
+        Public Property Enabled As Boolean
+            Get
+                Return _bar.Enabled
+            End Get
+            Set(value As Boolean)
+                _bar.Enabled = value
+            End Set
+        End Property
+        Public Property Minimum As Integer
+            Get
+                Return _bar.Minimum
+            End Get
+            Set(value As Integer)
+                _bar.Minimum = value
+            End Set
+        End Property
+        ''' <summary>The highest value the bar reaches (LargeChange is 1, so Maximum is reached).</summary>
+        Public Property Maximum As Integer
+            Get
+                Return _bar.Maximum
+            End Get
+            Set(value As Integer)
+                _bar.Maximum = value
+            End Set
+        End Property
+        Public Property Value As Integer
+            Get
+                Return _bar.Value
+            End Get
+            Set(value As Integer)
+                _bar.Value = Math.Max(_bar.Minimum, Math.Min(_bar.Maximum, value))
+            End Set
+        End Property
+        Public Property ScrollBarLook As New ScrollBarLook
+        Public Property SetFocusOnClick As Boolean
+        Public Property ViewStyle As ScrollBarViewStyle
+    End Class
+
+    ''' <summary>A horizontal scroll bar (Value, Scroll, ValueChanged are the Windows Forms ones).</summary>
+    Public Class UltraScrollBar
+        Inherits HScrollBar
+        Public Sub New()
+            LargeChange = 1
+            ScrollBarInfo = New ScrollBarInfo(Me)
+        End Sub
+        Public ReadOnly Property ScrollBarInfo As ScrollBarInfo
+        Public Property NonAutoSize As Size
+    End Class
+End Namespace
+
+Namespace Infragistics.Win.UltraWinEditors
+    ''' <summary>A text editor that holds a colour: Value is the colour, its name is shown as the text.</summary>
+    Public Class UltraColorPicker
+        Inherits UltraTextEditor
+        Private _color As Color = Color.Black
+        Public Event ColorChanged As EventHandler
+        Public Overrides Property Value As Object
+            Get
+                Return _color
+            End Get
+            Set(value As Object)
+                Dim c As Color = If(TypeOf value Is Color, DirectCast(value, Color), Color.Empty)
+                If c = _color Then Return
+                _color = c
+                Text = c.Name
+                RaiseEvent ColorChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+    End Class
+End Namespace
+
+Namespace Infragistics.UltraChart.Shared.Events
+    ''' <summary>A data point of the chart: its row and column labels and its value.</summary>
+    Public Class ChartDataEventArgs
+        Inherits EventArgs
+        Public Sub New(rowLabel As String, columnLabel As String, dataValue As Double)
+            Me.RowLabel = rowLabel
+            Me.ColumnLabel = columnLabel
+            Me.DataValue = dataValue
+        End Sub
+        Public ReadOnly Property RowLabel As String
+        Public ReadOnly Property ColumnLabel As String
+        Public ReadOnly Property DataValue As Double
+    End Class
+    Public Delegate Sub ChartDataEventHandler(sender As Object, e As ChartDataEventArgs)
+End Namespace
