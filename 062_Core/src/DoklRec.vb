@@ -4,9 +4,13 @@
 ''' </summary>
 Public Class DoklRec
     Public Enum EnumDoklType
-        Prijemka = 1
         Vydejka = 2
         Prevod = 4
+        ''' <summary>
+        ''' Zaznam DOKLADY_Prijemky, ktery statistiky obratu zakazniku (frmAC_Partners) scitaji:
+        ''' vydejka (2), jako v ostatnich srovnanich obratu (frmAC_BrandsToPartners, frmAC_PartnerBrands).
+        ''' </summary>
+        Prijemka = Vydejka
         Polozka = 1
     End Enum
 End Class
