@@ -101,7 +101,10 @@ Public Class StatistikyTests
 
     <Fact>
     Public Sub Inventarizace()
-        ' INVENTARIZACE: 10 received less 4 issued at 5 leave 6 pieces worth 30 on the card.
+        ' INVENTARIZACE: 10 received less 4 issued at 5 leave 6 pieces worth 30 on the card; a
+        ' cancelled receipt does not count.
+        Dim Storno = Insert("DOKLADY_Prijemky", "INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, ID_Sklad, Je_Storno) VALUES (1, dateadd(day, -1, getdate()), " & Sklad & ", 1)")
+        Polozka(Storno, 100, 0, 5, 500)
         Dim f As New IxleZa.Statistiky.frmSkladKartyInventarizace
         f.Show()
         Klik(f, "btnRefresh")
