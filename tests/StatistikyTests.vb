@@ -92,11 +92,14 @@ Public Class StatistikyTests
 
     <Fact>
     Public Sub HodnotaSkladu()
-        ' SKLAD_HODNOTA and PREHLED_HOD_SKLADU: each warehouse with the FIFO value of its cards.
+        ' SKLAD_HODNOTA and PREHLED_HOD_SKLADU: each warehouse with the FIFO value of its cards; an
+        ' archived warehouse is left out.
+        Insert("PROVOZOVNY_CIS_Sklady", "INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Provozovna, ID_Stredisko, ID_Level, Number, Name, Popis, Archivace) VALUES (1, 1, 1, N'S42', N'Archiv 041', N'', 1)")
         Dim f As New IxleZa.Statistiky.FrmHodnotaSkladu
         f.Show()
-        Dim r = Radek(Find(Of UltraGrid)(f, "IxleZaGrid1"), "Nazev", "[S41] - Sklad 041")
-        Assert.Equal(200.0, CDbl(r.Cells("Hodnota").Value))
+        Dim Grid = Find(Of UltraGrid)(f, "IxleZaGrid1")
+        Assert.Equal(200.0, CDbl(Radek(Grid, "Nazev", "[S41] - Sklad 041").Cells("Hodnota").Value))
+        Assert.Null(Radek(Grid, "Nazev", "[S42] - Archiv 041"))
     End Sub
 
     <Fact>
