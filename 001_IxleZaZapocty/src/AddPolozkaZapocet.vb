@@ -18,7 +18,7 @@ Public Class AddPolozkaZapocet
 #End Region
 #Region "Fce"
 
-    Public Sub New(ByVal ID As Integer, ByVal Typ As Core.NETCore.Doklady.Ostatni.Enums.TypDkl, ByVal IDZapocet As Integer, IDKontakt As Integer, ByVal AddNewMode As Boolean)
+    Public Sub New(ByVal ID As Integer, ByVal Typ As Core.NETCore.Doklady.Ostatni.Enums.TypDkl, ByVal IDZapocet As Integer, IDKontakt As Integer, Optional ByVal AddNewMode As Boolean = False)
 
         ' This call is required by the designer.
         InitializeComponent()

@@ -50,12 +50,12 @@ Public Class AddPolozkaFactoring
         If SQLRead.Read Then
 
             If AddNewMode = False Then
-                Ciselniky.Ciselnik.FillList(19, CboMena, 2, Val(SQLRead.Item("ID_Mena") & ""), True, " ", CType(-1, Core.CoreOld.enums_CntrSortType), CType(1, Core.CoreOld.enums_CntrSortOrder))
+                NETCore.Ciselniky.Ciselnik.FillList(19, CboMena, 2, Val(SQLRead.Item("ID_Mena") & ""), True, " ", CType(-1, Core.CoreOld.enums_CntrSortType), CType(1, Core.CoreOld.enums_CntrSortOrder))
                 nm_CastkaCizi.Text = Format(cSysnum(SQLRead.Item("Castka") & ""), "# ### ##0.000")
                 AX_Doklad1.IDDoklad = Val(SQLRead.Item("ID_Doklad") & "")
 
             Else
-                Ciselniky.Ciselnik.FillList(19, CboMena, 1, Setting.SettingForMenaKurz.HlavniObchodniMena, True, " ", CType(-1, Core.CoreOld.enums_CntrSortType), CType(1, Core.CoreOld.enums_CntrSortOrder))
+                NETCore.Ciselniky.Ciselnik.FillList(19, CboMena, 1, Setting.SettingForMenaKurz.HlavniObchodniMena, True, " ", CType(-1, Core.CoreOld.enums_CntrSortType), CType(1, Core.CoreOld.enums_CntrSortOrder))
                 ' Starts at zero, which validation rejects, so the user or a picked document must
                 ' supply an amount.
                 nm_CastkaCizi.Text = 0
@@ -166,7 +166,7 @@ Public Class AddPolozkaFactoring
         ' Picking a document overwrites the amount and currency with its remaining unpaid foreign
         ' amount and foreign currency.
         nm_CastkaCizi.Value = Format(Doklady.UniversalController.Castka(ID).Castka_ZbyvaUhradit_Cizi, "# ### ##0.000")
-        Ciselniky.Ciselnik.FillList(19, CboMena, 1, Doklady.UniversalController.Castka(ID).IDMenaCizi, False, " ", CType(-1, Core.CoreOld.enums_CntrSortType), CType(1, Core.CoreOld.enums_CntrSortOrder))
+        NETCore.Ciselniky.Ciselnik.FillList(19, CboMena, 1, Doklady.UniversalController.Castka(ID).IDMenaCizi, False, " ", CType(-1, Core.CoreOld.enums_CntrSortType), CType(1, Core.CoreOld.enums_CntrSortOrder))
     End Sub
 
 

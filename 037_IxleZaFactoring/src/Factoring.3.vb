@@ -53,7 +53,7 @@ Partial Public Class Factoring
             End If
             Database.Close(Res, Cmd)
         Catch ex As Exception
-            UI.MsgboxTranslated("Chyba načtení : " & Err.Description, MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated("Chyba načtení : " & Err.Description, MsgBoxStyle.Information, Nothing, "")
         End Try
 
         ' These steps run even if loading failed. The error is only shown in the message above.
@@ -157,21 +157,21 @@ Partial Public Class Factoring
     ''' </summary>
     Private Function ValidateForm() As Boolean
         If AX_Zakaznik1.IDKontakt = -1 Then
-            UI.MsgboxTranslated("Factoringová firma musí být určena.", MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated("Factoringová firma musí být určena.", MsgBoxStyle.Information, Nothing, "")
             Return False
         End If
         If nm_KUhrade.Value = 0 Then
-            UI.MsgboxTranslated("Částka je povinný údaj.", MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated("Částka je povinný údaj.", MsgBoxStyle.Information, Nothing, "")
             nm_KUhrade.Focus()
             Return False
         End If
         If nm_Kurz.Value = 0 Then
-            UI.MsgboxTranslated("Kurz je povinný údaj. Kurz musí být jiný než nula.", MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated("Kurz je povinný údaj. Kurz musí být jiný než nula.", MsgBoxStyle.Information, Nothing, "")
             nm_Kurz.Focus()
             Return False
         End If
         If CboMena.SelectedItem.DataValue = -1 Then
-            UI.MsgboxTranslated("Měna je povinný údaj.", MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated("Měna je povinný údaj.", MsgBoxStyle.Information, Nothing, "")
             CboMena.Focus()
             Return False
         End If

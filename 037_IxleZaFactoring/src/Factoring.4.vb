@@ -131,7 +131,7 @@ Partial Public Class Factoring
     Private Function Lock(ByVal Level As NETCore.Doklady.Vydane.Enums.StavyZpracovani) As Boolean
         'Overime jeslti je tato uroven uz zamknuta
 
-        If Not UI.ConfirmPasswordDialog() Then
+        If Not Users.UI.ConfirmPasswordDialog() Then
             ' Every early exit reloads the state, so the buttons and read-only fields match what
             ' is stored.
             NacistStavZpracovani()
@@ -271,7 +271,7 @@ Partial Public Class Factoring
         End If
 
         'Pozadame uzivatele o zadani Hesla
-        If Not UI.ConfirmPasswordDialog() Then Exit Sub
+        If Not Users.UI.ConfirmPasswordDialog() Then Exit Sub
 
         Select Case Level
             Case NETCore.Doklady.Vydane.Enums.StavyZpracovani.ZAVEDENI_ZAKAZKY

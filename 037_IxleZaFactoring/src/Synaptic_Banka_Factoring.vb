@@ -1,5 +1,5 @@
 Imports Infragistics.Win.UltraWinGrid
-Imports Core.NETCore.Language.Translator
+Imports IxleZa.Factoring.Translator
 Imports Core.NETCore.UI
 Imports Core.NETCore
 Imports Core.NETCore.UserInterface.MainForm

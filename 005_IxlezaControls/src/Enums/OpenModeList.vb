@@ -28,5 +28,8 @@ Namespace Enums
         NewRecord = _New
         EditT = _Edit
         EditRecord = _Edit
+        Adding = _New
+        Updating = _Edit
+        CheckAccess = _Edit
     End Enum
 End Namespace

@@ -41,6 +41,7 @@ Public Class ExchangeRates
         GetPurchasePrice = BuyPriceCalculation
         ProductPrice = SellPriceCalculation
         Concurence_fromCurrency_ToForMat = ConcurencyPriceCalculation
+        Default_AutoMLOKdePrvnimZnakuJeHlavniMena = _base
     End Enum
 
     ''' <summary>

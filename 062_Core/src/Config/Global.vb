@@ -37,6 +37,26 @@ Public Class [Global]
                 End Try
             End Get
         End Property
+        ''' <summary>
+        ''' Zaokrouhleni castek dokladu v mene IDMena (-1: hlavni obchodni mena): na tolik mist, kolik
+        ''' desetinnych mist ma format meny (a_Ciselnik.Val_3, napr. #,##0.00 na setiny).
+        ''' </summary>
+        Public Function RoundStyle(ByVal IDMena As Integer) As Utils.Enums.RoundStyle
+            If IDMena < 1 Then IDMena = Setting.SettingForMenaKurz.HlavniObchodniMena
+            Dim Cmd As New SqlCommand("SELECT Val_3 FROM a_Ciselnik WHERE ID=@ID", NETCore.Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@ID", IDMena)
+                Dim f As String = Trim(Cmd.ExecuteScalar & "")
+                Dim Mist As Integer = If(f.Contains("."), f.Length - f.IndexOf(".") - 1, 0)
+                Return CType(Utils.Enums.RoundStyle.Jednotky + Math.Min(Mist, 3), Utils.Enums.RoundStyle)
+            Finally
+                NETCore.Database.Close(Cmd)
+            End Try
+        End Function
+        ''' <summary>Smer zaokrouhleni castek dokladu v mene IDMena: matematicky.</summary>
+        Public Function RoundType(ByVal IDMena As Integer) As Utils.Enums.RoundType
+            Return Utils.Enums.RoundType.Matematicky
+        End Function
         ''' <summary>Zakladni splatnost prevodem ve dnech (nastaveni BaseMaturityWireTransfer).</summary>
         Public Shared ReadOnly Property BaseMaturityWT As Integer
             Get

@@ -11,6 +11,8 @@ Public Class AX_Doklad
         [Double] = 3
         ' Jmeno, ktere uklada navrhar 046 (Karta_CRM).
         BSP = Standard
+        FormatFromForm = Standard
+        VPF_CisloDokladu = Standard
     End Enum
 
     Friend WithEvents LblDoklad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}
@@ -158,6 +160,11 @@ Public Class AX_Doklad
                 RaiseEvent SelectDoklad(iIDDoklad)
             End If
         End Using
+    End Sub
+
+    ''' <summary>Nabidne doklady k vyberu jako tlacitko vybrat.</summary>
+    Public Sub GetDoklad()
+        BtnGet_Click(BtnGet, EventArgs.Empty)
     End Sub
 
     Private Sub BtnEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnEdit.Click

@@ -75,6 +75,26 @@ Namespace Uhrady
         End If
     End Sub
 
+    ''' <summary>
+    ''' Uhradí doklady zápočtu IDZapocet (DOKLADY_Zapocty) jejich započtenými částkami v cizí měně;
+    ''' doklad, který tento zápočet už uhradil, přeskočí.
+    ''' </summary>
+    Public Shared Sub DorovnatSouvisejici(ByVal IDZapocet As Integer)
+        Dim t As New DataTable
+        Using cn As SqlConnection = NETCore.Database.Connection
+            Dim cm As New SqlCommand("SELECT Z.ID_Doklad, Z.ID_Mena_Cizi, Z.Castka_Pouzita_Cizi, Z.Kurz FROM DOKLADY_Zapocty Z WHERE Z.ID_Zapocet=@ID " &
+                                     "AND NOT EXISTS (SELECT 1 FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=Z.ID_Doklad AND U.ID_Uhrada=@ID AND U.ID_Uhrada_Typ=@Typ)", cn)
+            cm.Parameters.AddWithValue("@ID", IDZapocet)
+            cm.Parameters.AddWithValue("@Typ", CInt(NETCore.Payments.Enums.PaymentDocTypes.Zapocet))
+            t.Load(cm.ExecuteReader)
+        End Using
+        Dim Cislo As String = NETCore.Doklady.UniversalController.Cislo(IDZapocet)
+        For Each r As DataRow In t.Rows
+            Create(CInt(r("ID_Doklad")), IDZapocet, NETCore.Payments.Enums.PaymentDocTypes.Zapocet, CInt(NETCore.Payments.Enums.PaymentTypes.Zapocet), CInt(Val(r("ID_Mena_Cizi") & "")),
+                   Math.Abs(CDbl(Val(r("Castka_Pouzita_Cizi") & ""))), Now, "Zápočet " & Cislo, True, CDbl(Val(r("Kurz") & "")), False)
+        Next
+    End Sub
+
     ''' <summary>Smaže úhradu a spočte znovu stav úhrady jejího dokladu.</summary>
     Public Shared Sub Delete(ByVal IDUhrada As Integer)
         Dim IDDoklad As Integer

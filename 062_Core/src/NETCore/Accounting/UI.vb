@@ -62,6 +62,16 @@ Public Class UI
         End Using
     End Function
 
+    ''' <summary>
+    ''' Zapisy deniku (UCTO_Denik) dokladu ID v okne; Typ rika, k cemu se ID vazi. S Modal se okno
+    ''' otevre modalne.
+    ''' </summary>
+    Public Shared Sub ViewLikvidace(ByVal ID As Integer, ByVal Typ As Enums.TypVazbyDeniku, Optional ByVal Modal As Boolean = False)
+        Dim f As New Form With {.Text = Ixleza.Controls.TSaver.TranslateObject("Likvidace dokladu"), .Size = New Size(640, 320)}
+        f.Controls.Add(New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .DataSource = Tabulka("SELECT Datum, UCT_MD, UCT_DL, Castka, Text FROM UCTO_Denik WHERE ID_Doklad=@P0 ORDER BY Datum", ID)})
+        If Modal Then f.ShowDialog() Else f.Show()
+    End Sub
+
     Private Shared Function Tabulka(ByVal SQL As String, ParamArray Hodnoty As Object()) As DataTable
         Dim t As New DataTable
         Dim a As New SqlDataAdapter(SQL, Database.Connection)

@@ -18,6 +18,10 @@ Public Class Uctovani
         Preuctovat("ID_Uhrada", ID, "DOKLADY_Uhrady")
     End Sub
 
+    Public Shared Sub PreuctovatFactoring(ByVal ID As Integer)
+        Preuctovat("ID_Doklad", ID, "DOKLADY")
+    End Sub
+
     Public Shared Sub PreuctovatZalohu(ByVal ID As Integer)
         Preuctovat("ID_Doklad", ID, "DOKLADY")
     End Sub

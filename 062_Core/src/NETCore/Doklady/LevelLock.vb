@@ -8,6 +8,11 @@ Namespace NETCore.Doklady
 Public Class LevelLock
     Public Enum LevelLockLevels
         LedgerRelease = 6
+        LEVEL_ZAVEDENIDOKLADU = 1
+        LEVEL_REGISTRACE = 2
+        LEVEL_KONTROLA_FAKTURY = 4
+        LEVEL_ZAUCTOVANI_FAKTURY = 6
+        LEVEL_SCHVALENI_UHRADY = 7
     End Enum
 
     Public Shared Function LockState(ByVal IDDoklad As Integer, ByVal Level As LevelLockLevels) As Boolean

@@ -23,6 +23,7 @@ Public Class UniversalController
     Public Enum StavDokladu
         Neuhrazeno = 0
         Uhrazeno = 1
+        Uhrazen = 1
         Castecne_uhrazeno = 2
         ''' <summary>K dokladu je vytvoren prikaz k uhrade.</summary>
         Ve_zpracovani = 3
@@ -47,12 +48,14 @@ Public Class UniversalController
         Public Castka_ZbyvaUhradit_Cizi As Double
         Public Uhrada As StavDokladu
         Public IDMenaCizi As Integer
+        ''' <summary>Kurz dokladu (DOKLADY.Kurz); bez kurzu 1.</summary>
+        Public Kurz As Double
     End Structure
 
     ''' <summary>Částky dokladu (DOKLADY) a jeho úhrad (DOKLADY_Uhrady).</summary>
     Public Shared Function Castka(ByVal ID As Integer) As CastkaDokladu
         Dim r As New CastkaDokladu
-        Dim Cmd As New SqlCommand("SELECT isnull(D.Castka,0) AS Castka, isnull(D.Castka_Cizi,0) AS Castka_Cizi, isnull(D.ID_Mena,0) AS ID_Mena, isnull(D.ID_Mena_Cizi,0) AS ID_Mena_Cizi, " &
+        Dim Cmd As New SqlCommand("SELECT isnull(D.Castka,0) AS Castka, isnull(D.Castka_Cizi,0) AS Castka_Cizi, isnull(D.ID_Mena,0) AS ID_Mena, isnull(D.ID_Mena_Cizi,0) AS ID_Mena_Cizi, isnull(D.Kurz,0) AS Kurz, " &
                                   "(SELECT isnull(sum(U.Castka),0) FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=D.ID) AS Uhrazeno, " &
                                   "(SELECT isnull(sum(U.Castka_Cizi),0) FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=D.ID) AS Uhrazeno_Cizi FROM DOKLADY D WHERE D.ID=@ID", Database.Connection)
         Cmd.Parameters.AddWithValue("@ID", ID)
@@ -63,6 +66,8 @@ Public Class UniversalController
                 r.Castka_Cizi = CDbl(rd("Castka_Cizi"))
                 r.IDMena = CInt(rd("ID_Mena"))
                 r.IDMenaCizi = CInt(rd("ID_Mena_Cizi"))
+                r.Kurz = CDbl(rd("Kurz"))
+                If r.Kurz = 0 Then r.Kurz = 1
                 r.Castka_Uhrazeno = CDbl(rd("Uhrazeno"))
                 r.Castka_Uhrazeno_Cizi = CDbl(rd("Uhrazeno_Cizi"))
                 r.Castka_ZbyvaUhradit = Math.Abs(r.Castka) - Math.Abs(r.Castka_Uhrazeno)
@@ -123,6 +128,11 @@ Public Class UniversalController
         Dim v As Object = Hodnota("ID_Kontakt", ID)
         If v Is Nothing OrElse IsDBNull(v) Then Return -1
         Return CInt(v)
+    End Function
+
+    ''' <summary>Cizi mena dokladu (DOKLADY.ID_Mena_Cizi); 0 bez cizi meny.</summary>
+    Public Shared Function IDMenaCizi(ByVal ID As Integer) As Integer
+        Return CInt(Val(Hodnota("ID_Mena_Cizi", ID) & ""))
     End Function
 
     ''' <summary>Cislo dokladu.</summary>

@@ -37,6 +37,14 @@ Public Class UI
         Cbo.Value = Selected
     End Sub
 
+    ''' <summary>
+    ''' Formy uhrady (DOKLADY_CIS_FormyUhrady); vybrana IDSelected, neni-li zadna (pod 1), forma
+    ''' Typ. IDPartner a Prazdny se nepouzivaji.
+    ''' </summary>
+    Public Shared Sub FillListOfPaymentOptions(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer, ByVal Typ As Payments.Enums.PaymentTypes, ByVal IDPartner As Integer, ByVal Prazdny As String)
+        Naplnit(Cbo, New SqlCommand("SELECT ID, FormaUhrady FROM DOKLADY_CIS_FormyUhrady ORDER BY ID", Database.Connection), If(IDSelected > 0, IDSelected, CInt(Typ)), False)
+    End Sub
+
     ''' <summary>Skupiny objednavek (SYSTEM_Kontakty_SkupinyObjednavek), s prazdnou polozkou.</summary>
     Public Shared Sub GetList_SkupinyObjednavek(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor)
         Naplnit(Cbo, New SqlCommand("SELECT ID, Nazev FROM SYSTEM_Kontakty_SkupinyObjednavek ORDER BY Nazev", Database.Connection), -1, True, Ixleza.Controls.TSaver.TranslateObject("<nenastaveno>"))

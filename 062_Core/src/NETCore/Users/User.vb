@@ -235,6 +235,9 @@ Public Class User
         Licence = 9
         PrehledZavazky = 10
         PrehledPohledavky = 11
+        ''' <summary>Doklady (zapocty ...).</summary>
+        Doklady = 12
+        Factoring = 13
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -303,6 +306,21 @@ Public Class User
         OvlastniSpravceStredisek = 46
         PverenaProvozovna = 47
         PripojenaStrediska = 48
+        ''' <summary>Doklady: vlastni doklady, doklady vlastnich kontaktu, strediska relace (s
+        ''' pripojenymi) nebo strediska uzivatele (s pripojenymi).</summary>
+        VlastniDoklady = 49
+        VlastniKontakty = 50
+        VlastniStredisko = 51
+        VlastniStrediskoAPripojene = 52
+        VlastniStrediskoUzivatele = 53
+        VlastniStrediskoUzivateleAPripojene = 54
+        ' Tytez volby, jak je jmenuje factoring (037).
+        oprTydenAktualni = VlastniDoklady
+        oprProvozovnyZakazniky = VlastniKontakty
+        oprStredisko = VlastniStredisko
+        oprStrediskoPripojene = VlastniStrediskoAPripojene
+        oprMesicAktualni = VlastniStrediskoUzivatele
+        oprMesicStrediskoPripojene = VlastniStrediskoUzivateleAPripojene
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

@@ -29,5 +29,10 @@ Public Enum AttachDocType
     Prijmovy_pokladní_dokald = 7
     PrijmovyDoklad = 7
     VydajovyPokladni_doklad = 7
+    ''' <summary>Doklad (DOKLADY): zapocty, factoring a ostatni doklady.</summary>
+    Dokument = 1
+    Zapocet = 1
+    Factoring = 1
+    None = -1
 End Enum
 End Namespace

@@ -4,5 +4,9 @@ Namespace NETCore.Accounting.Enums
 ''' </summary>
 Public Enum TypVazbyDeniku
     FinancniCeny = 0
+    ''' <summary>Zapocet (DOKLADY.ID).</summary>
+    Zapocty = 0
+    ''' <summary>Doklad (DOKLADY.ID).</summary>
+    Doklady = 0
 End Enum
 End Namespace

@@ -6,5 +6,7 @@ Public Enum DocumentType
     NakladoveListDoprava = 800001
     Code_NakladovyListPokladnySkladovy = 800002
     Synaptic_Prevod = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Prevod
+    Zapocet = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_Zapocet
+    Factoring = Core.[Shared].DocumentSeries.Enums.DocumentType.Factoring
 End Enum
 End Namespace

@@ -11,5 +11,7 @@ Public Enum EventsPrivate
     ShowEditContactList = 6
     ''' <summary>Zmena zalozky hlavniho okna (napr. jiny zakaznik v popredi).</summary>
     SystemEventsTabChanged = 7
+    ''' <summary>Zmena nakupnich dokladu (zapocty ...).</summary>
+    Refresh_Doklady_Nakupni = 8
 End Enum
 End Namespace

@@ -16,5 +16,7 @@ Public Enum PaymentDocTypes
     FirmaBP = 3
     ''' <summary>Halerove vyrovnani.</summary>
     Dorovnani = 4
+    ''' <summary>Zapocet (DOKLADY_Zapocty).</summary>
+    Zapocet = 5
 End Enum
 End Namespace

@@ -9,5 +9,9 @@ Public Enum PaymentTypes
     Hotove = 1
     BankTransfer = 2
     DopravniSluzba = 3
+    Prevodem = BankTransfer
+    ''' <summary>Factoringova smlouva.</summary>
+    FactoringContract = 5
+    Zapocet = 4
 End Enum
 End Namespace

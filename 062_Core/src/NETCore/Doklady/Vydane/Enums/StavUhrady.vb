@@ -5,5 +5,11 @@ Namespace NETCore.Doklady.Vydane.Enums
 Public Enum StavUhrady
     Vse = -1
     NEZADAN = Vse
+    ''' <summary>Jen neuhrazene (DOKLADY.Je_Uhrazeno 0).</summary>
+    Neuhrazeno = 0
+    Neuhrazeny = 0
+    ''' <summary>Jen uhrazene (DOKLADY.Je_Uhrazeno 1).</summary>
+    Uhrazeno = 1
+    Uhrazeny = 1
 End Enum
 End Namespace

@@ -1,0 +1,79 @@
+Imports System.Data.SqlClient
+
+Namespace NETCore.Doklady
+''' <summary>
+''' Vyber dokladu (DOKLADY) do jinych dokladu: okno se seznamem dokladu podle partnera, typu,
+''' obdobi a stavu uhrady, ze ktereho uzivatel oznaci jeden nebo vice dokladu.
+''' </summary>
+Public Class UI
+
+    ''' <summary>
+    ''' Doklady partnera IDPartner (-1 vsech partneru), ktere uzivatel vybere: prijate, vydane,
+    ''' zapocty, factoring a interni podle voleb, s datem od DatumOd do DatumDo (nezadane
+    ''' neomezuje) a ve stavu uhrady StavUhrady. Po Storno je seznam prazdny.
+    ''' </summary>
+    Public Shared Function ListGroup(ByVal IDPartner As Integer, Optional ByVal Filtr As Seznam_Doklady.FiltrKontaktu = Seznam_Doklady.FiltrKontaktu.PouzeTahleFirma,
+                                     Optional ByVal Prijate As Boolean = True, Optional ByVal Vydane As Boolean = True, Optional ByVal Zapocty As Boolean = True,
+                                     Optional ByVal Factoring As Boolean = True, Optional ByVal Interni As Boolean = True, Optional ByVal ZobrazitStavUhrady As Boolean = False,
+                                     Optional ByVal DatumOd As Date = Nothing, Optional ByVal DatumDo As Date = Nothing,
+                                     Optional ByVal StavUhrady As Vydane.Enums.StavUhrady = Vydane.Enums.StavUhrady.Vse,
+                                     Optional ByVal DodaciListy As GrmGetDoklady.ZobrazeniDodacichListu = GrmGetDoklady.ZobrazeniDodacichListu.Vse) As List(Of Integer)
+        Dim Typy As New List(Of Integer)
+        If Prijate Then Typy.Add(1)
+        If Vydane Then Typy.Add(2)
+        If Zapocty Then Typy.Add(3)
+        If Factoring Then Typy.Add(5)
+        If Interni Then Typy.Add(8)
+        If Filtr = Seznam_Doklady.FiltrKontaktu.Vse Then IDPartner = -1
+        Return Vybrat(IDPartner, Typy, DatumOd, DatumDo, StavUhrady)
+    End Function
+
+    ''' <summary>Vydane (Vydane True) nebo prijate doklady vsech partneru, jako ListGroup.</summary>
+    Public Shared Function ListGroup(ByVal Vydane As Boolean, ByVal DatumOd As Date, ByVal DatumDo As Date, ByVal StavUhrady As Vydane.Enums.StavUhrady) As List(Of Integer)
+        Return Vybrat(-1, New List(Of Integer) From {If(Vydane, 2, 1)}, DatumOd, DatumDo, StavUhrady)
+    End Function
+
+    Private Shared Function Vybrat(ByVal IDPartner As Integer, ByVal Typy As List(Of Integer), ByVal DatumOd As Date, ByVal DatumDo As Date, ByVal StavUhrady As Vydane.Enums.StavUhrady) As List(Of Integer)
+        Dim Vysledek As New List(Of Integer)
+        If Typy.Count = 0 Then Return Vysledek
+        Dim cm As New SqlCommand("SELECT D.ID, D.Cislo_Dokladu, D.Datum, K.NazevFirmy AS Partner, D.Castka, D.Castka_Cizi FROM DOKLADY D LEFT JOIN SYSTEM_Kontakty K ON K.ID=D.ID_Kontakt " &
+                                 "WHERE D.ID_TypDokladu IN (" & String.Join(",", Typy) & ") AND (@IDPartner=-1 OR D.ID_Kontakt=@IDPartner) " &
+                                 "AND (@Od IS NULL OR D.Datum>=@Od) AND (@Do IS NULL OR D.Datum<=@Do) " &
+                                 "AND (@Stav=-1 OR (@Stav=1 AND isnull(D.Je_Uhrazeno,0)=1) OR (@Stav=0 AND isnull(D.Je_Uhrazeno,0)<>1)) ORDER BY D.Datum DESC", Database.Connection)
+        cm.Parameters.AddWithValue("@IDPartner", IDPartner)
+        cm.Parameters.AddWithValue("@Od", If(DatumOd = Nothing, CObj(DBNull.Value), DatumOd))
+        cm.Parameters.AddWithValue("@Do", If(DatumDo = Nothing, CObj(DBNull.Value), DatumDo))
+        cm.Parameters.AddWithValue("@Stav", CInt(StavUhrady))
+        Dim t As New DataTable
+        Try
+            t.Load(cm.ExecuteReader)
+        Finally
+            Database.Close(cm)
+        End Try
+        Using f As New Form, Grd As New DataGridView, BtnOK As New Button
+            f.Text = Ixleza.Controls.TSaver.TranslateObject("Výběr dokladů")
+            f.StartPosition = FormStartPosition.CenterParent
+            f.ClientSize = New Size(560, 320)
+            Grd.Name = "Grd"
+            Grd.Dock = DockStyle.Fill
+            Grd.ReadOnly = True
+            Grd.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            Grd.MultiSelect = True
+            Grd.DataSource = t
+            BtnOK.Name = "BtnOK"
+            BtnOK.Text = "OK"
+            BtnOK.Dock = DockStyle.Bottom
+            BtnOK.DialogResult = DialogResult.OK
+            f.Controls.Add(Grd)
+            f.Controls.Add(BtnOK)
+            f.AcceptButton = BtnOK
+            If f.ShowDialog() = DialogResult.OK Then
+                For Each r As DataGridViewRow In Grd.SelectedRows
+                    Vysledek.Add(CInt(r.Cells("ID").Value))
+                Next
+            End If
+        End Using
+        Return Vysledek
+    End Function
+End Class
+End Namespace

@@ -1,0 +1,15 @@
+Namespace NETCore.Doklady.Vydane.Enums
+''' <summary>
+''' Stupne zpracovani dokladu; cislo je uroven podpisu (DOKLADY.Podpis_LEVELn), jako
+''' LevelLock.LevelLockLevels.
+''' </summary>
+Public Enum StavyZpracovani
+    ZAVEDENI_ZAKAZKY = 1
+    Protokolace_Zakazky = 2
+    Kalkulace_Zakazky = 3
+    Formalni_Kontrola_Dokladu = 4
+    Uhrada = 5
+    Zauctovani_Dokladu = 6
+    Schvaleni_Uhrady = 7
+End Enum
+End Namespace

@@ -1,0 +1,195 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' 001 Zapocty on the SQL Server stand-in: a partner with a received invoice (a liability) and an
+''' issued invoice (a receivable); ZAPOC_SEZNAM lists the offsets, a new offset of the two is made
+''' through the list (partner picked in 046's picker, documents picked on the offset's two tabs),
+''' printed to the print server's queue and saved; an offset without a partner is refused.
+''' </summary>
+<Collection("Start")>
+Public Class ZapoctyTests
+    Implements IDisposable
+
+    Private ReadOnly Made As New List(Of String)
+    Private ReadOnly Partner As Integer
+    Private ReadOnly Shown As New List(Of String)
+    Private ReadOnly Watch As New Timer With {.Interval = 100}
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        ' The language the login sets.
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        ' What MapClasses hands in.
+        Core.NETCore.Partneri.Partner.SetNew(Ixleza.Partneri.PCLInterface_Partneri.GetNew)
+        Core.NETCore.Doklady.Ostatni.Zapocet.SetNew(IxleZa.Zapocty.PCLZapocty.GetNew)
+        ' Documents open inside the main window.
+        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        Partner = Insert("SYSTEM_Kontakty", "INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Mena) VALUES (N'Partner Zápočet', 0, 1)")
+        Doklad(1, "FP001-1", 1210)
+        Doklad(2, "FV001-1", 605)
+        ' A message box is noted and closed, so no test waits on it.
+        AddHandler Watch.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).ToList
+                                       Shown.Add(String.Join(" ", f.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))))
+                                       f.Close()
+                                   Next
+                               End Sub
+        Watch.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Watch.Dispose()
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        Value("DELETE FROM DOKLADY_Zapocty WHERE ID_Zapocet IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")")
+        Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")")
+        Value("DELETE FROM OBROLIN_PrintSpooler WHERE ReportName=N'Zápočet'")
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt=" & Partner)
+        For Each s In Made
+            Value(s)
+        Next
+        For Each f In Application.OpenForms.Cast(Of Form).ToList
+            If f.GetType.Assembly Is GetType(IxleZa.Zapocty.PCLZapocty).Assembly Then f.Dispose()
+        Next
+    End Sub
+
+#Region "Helpers"
+    Private Function Insert(Table As String, Sql As String) As Integer
+        Dim ID = CInt(Value(Sql & "; SELECT SCOPE_IDENTITY()"))
+        Made.Insert(0, "DELETE FROM " & Table & " WHERE ID=" & ID)
+        Return ID
+    End Function
+
+    ''' <summary>An unpaid invoice of yesterday of type 1 (received) or 2 (issued), in CZK.</summary>
+    Private Sub Doklad(Typ As Integer, Cislo As String, Castka As Double)
+        Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, Datum_Splatnost, Cislo_Dokladu, ID_Kontakt, ID_Stredisko, ID_Mena, ID_Mena_Cizi, Kurz, Castka, Castka_Cizi, Je_Uhrazeno) " &
+              "VALUES (" & Typ & ", 1, dateadd(day, -1, getdate()), dateadd(day, 10, getdate()), N'" & Cislo & "', " & Partner & ", 1, 1, 1, 1, " & Castka & ", " & Castka & ", 0)")
+    End Sub
+
+    Private Shared Sub WaitFor(Done As Func(Of Boolean))
+        Dim Until = Now.AddSeconds(60)
+        Do Until Done() OrElse Now > Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(Done())
+    End Sub
+
+    ''' <summary>Runs Action, which opens a modal window; Act gets it on each tick until it returns True.</summary>
+    Private Shared Sub WithDialog(Action As Action, Match As Func(Of Form, Boolean), Act As Func(Of Form, Boolean))
+        Dim Done As Boolean = False
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Done Then Return
+                                      Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(d) d.Visible AndAlso d.Modal AndAlso Match(d))
+                                      If Dlg IsNot Nothing Then Done = Act(Dlg)
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+        Assert.True(Done)
+    End Sub
+
+    Private Shared Sub Tool(c As Control, Text As String)
+        FindAll(Of ToolStrip)(c).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = Text).PerformClick()
+    End Sub
+
+    Private Shared Function FindAll(Of T As Control)(c As Control) As IEnumerable(Of T)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) FindAll(Of T)(x).Concat(If(TypeOf x Is T, {DirectCast(x, T)}, {})))
+    End Function
+
+    ''' <summary>The document picker: the row of document Cislo selected and confirmed.</summary>
+    Private Shared Function VybratDoklad(d As Form, Cislo As String) As Boolean
+        Dim Grd = Find(Of DataGridView)(d, "Grd")
+        Dim Radek = Grd.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) CStr(r.Cells("Cislo_Dokladu").Value) = Cislo)
+        If Radek Is Nothing Then Return False
+        Grd.ClearSelection()
+        Radek.Selected = True
+        Find(Of Button)(d, "BtnOK").PerformClick()
+        Return True
+    End Function
+
+    ''' <summary>046's partner picker: the partner's row selected once the list has loaded, and OK.</summary>
+    Private Function VybratPartnera(d As Form) As Boolean
+        Dim Grd = Find(Of UltraGrid)(d, "Grd")
+        Dim Radek = Grd.Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) CInt(r.Cells("ID").Value) = Partner)
+        If Radek Is Nothing Then Return False
+        Radek.Selected = True
+        Grd.ActiveRow = Radek
+        Find(Of Button)(d, "BtnOK").PerformClick()
+        Return True
+    End Function
+
+    ''' <summary>A click on a label-like button (NButton), as the user's click raises it.</summary>
+    Private Shared Sub Klik(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Zapocty() As IxleZa.Zapocty.FrmSeznamZapoctu
+        ' As 020's RunModuleInternal opens ZAPOC_SEZNAM (right 96).
+        Dim f As New IxleZa.Zapocty.FrmSeznamZapoctu
+        f.Show()
+        Return f
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub NovyZapocetPohledavkyAZavazku()
+        Dim Report = Insert("PRINT_Report", "INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies) VALUES (23, N'Zápočet', 0, 1)")
+        Dim Seznam = Zapocty()
+        Dim Grid = Find(Of UltraGrid)(Seznam, "DocumentGrid")
+        ' Nový: the partner is picked in 046's list, and the offset opens in its window.
+        WithDialog(Sub() Tool(Seznam, "Nový"), Function(d) d.GetType.Name = "UI_Seznam", AddressOf VybratPartnera)
+        Dim Okno = Application.OpenForms.OfType(Of IxleZa.Zapocty.FrmZapocet).Single
+        Dim ID = CInt(Value("SELECT ID FROM DOKLADY WHERE ID_DruhDokladu=15551 AND ID_Kontakt=@ID", Partner))
+        ' The liability on the Závazky tab, the receivable on the Pohledávky tab.
+        WithDialog(Sub() Tool(Find(Of Control)(Okno, "Synaptic_Zapocty_Doklady1"), "Nový"), Function(d) d.Text = "Výběr dokladů", Function(d) VybratDoklad(d, "FP001-1"))
+        WithDialog(Sub() Tool(Find(Of Control)(Okno, "Synaptic_Zapocty_Doklady2"), "Nový"), Function(d) d.Text = "Výběr dokladů", Function(d) VybratDoklad(d, "FV001-1"))
+        Assert.Equal(-1210.0, CDbl(Value("SELECT Castka_Pouzita_Cizi FROM DOKLADY_Zapocty WHERE ID_Zapocet=@ID AND ID_Typ=1", ID)))
+        Assert.Equal(605.0, CDbl(Value("SELECT Castka_Pouzita_Cizi FROM DOKLADY_Zapocty WHERE ID_Zapocet=@ID AND ID_Typ=2", ID)))
+        ' We owe the partner what is left: 605 - 1210.
+        Assert.Equal(-605.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
+        ' Tisk saves the offset (its final number) and puts it in the print server's queue.
+        WithDialog(Sub() Klik(Find(Of Control)(Okno, "btnPrint")), Function(d) d.Text = "Zápočet",
+                   Function(d)
+                       Find(Of Button)(d, "btnTisk").PerformClick()
+                       Return True
+                   End Function)
+        Assert.Equal(Report, CInt(Value("SELECT ID_Report FROM OBROLIN_PrintSpooler WHERE ReportQry='" & ID & "'")))
+        Dim Cislo = CStr(Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", ID))
+        Assert.Equal("Partner Zápočet", Value("SELECT Adresa_ODB_Nazev FROM DOKLADY WHERE ID=@ID", ID))
+        Okno.ConfirmDialog()
+        ' The list shows it with the partner and the amount.
+        Tool(Seznam, "Aktualizovat")
+        WaitFor(Function() Grid.Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = ID))
+        Dim Radek = Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID)
+        Assert.Equal("Partner Zápočet", Radek.Cells("Nazev_Firmy").Value)
+        Assert.Equal(Cislo, Radek.Cells("Cislo_Dokladu").Value)
+        Assert.Equal(-605.0, CDbl(Radek.Cells("Castka").Value))
+        Assert.Empty(Shown)
+    End Sub
+
+    <Fact>
+    Public Sub ZapocetBezPartneraSeNeulozi()
+        Dim ID = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, Datum_Splatnost, Cislo_Dokladu, ID_Kontakt, ID_Stredisko, ID_Mena, ID_Mena_Cizi, Kurz) " &
+                            "VALUES (3, 15551, getdate(), getdate(), N'ZAP001-X', @ID, 1, 1, 1, 1); SELECT SCOPE_IDENTITY()", Partner))
+        Core.NETCore.Doklady.Ostatni.Zapocet.GetNew.Open(ID)
+        Dim Okno = Application.OpenForms.OfType(Of IxleZa.Zapocty.FrmZapocet).Single
+        Find(Of Ixleza.Partneri.ctlPartner)(Okno, "AX_Zakaznik1").IDKontakt = -1
+        Find(Of Control)(Okno, "TxtPoznamka").Text = "bez partnera"
+        Okno.ConfirmDialog()
+        WaitFor(Function() Shown.Count > 0)
+        Assert.Contains("Zákazník musí být určen.", Shown.Single)
+        Assert.True(Okno.Visible)
+        Assert.Equal(Partner, CInt(Value("SELECT ID_Kontakt FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal("", Value("SELECT isnull(Poznamka, '') FROM DOKLADY WHERE ID=@ID", ID))
+    End Sub
+End Class
