@@ -192,4 +192,27 @@ Public Class ZapoctyTests
         Assert.Equal(Partner, CInt(Value("SELECT ID_Kontakt FROM DOKLADY WHERE ID=@ID", ID)))
         Assert.Equal("", Value("SELECT isnull(Poznamka, '') FROM DOKLADY WHERE ID=@ID", ID))
     End Sub
+    <Fact>
+    Public Sub ZavazekSeZapocitavaJenZaporne()
+        ' An offset of the partner with the liability set off at -1210; its item edited to +100 is
+        ' refused (a liability is set off with a negative amount) and stays as it was.
+        Dim ID = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, Datum_Splatnost, Cislo_Dokladu, ID_Kontakt, ID_Stredisko, ID_Mena, ID_Mena_Cizi, Kurz) " &
+                            "VALUES (3, 15551, getdate(), getdate(), N'ZAP001-Y', @ID, 1, 1, 1, 1); SELECT SCOPE_IDENTITY()", Partner))
+        Value("INSERT INTO DOKLADY_Zapocty (ID_Typ, ID_Zapocet, ID_Doklad, ID_Mena, ID_Mena_Cizi, Castka_Pouzita, Castka_Pouzita_Cizi, Kurz) " &
+              "SELECT 1, " & ID & ", ID, 1, 1, -1210, -1210, 1 FROM DOKLADY WHERE Cislo_Dokladu=N'FP001-1'")
+        Core.NETCore.Doklady.Ostatni.Zapocet.GetNew.Open(ID)
+        Dim Zavazky = Find(Of Control)(Application.OpenForms.OfType(Of IxleZa.Zapocty.FrmZapocet).Single, "Synaptic_Zapocty_Doklady1")
+        Dim Grd = Find(Of UltraGrid)(Zavazky, "Grd")
+        Grd.Rows(0).Selected = True
+        Grd.ActiveRow = Grd.Rows(0)
+        WithDialog(Sub() Tool(Zavazky, "Otevřít"), Function(d) TypeOf d Is IxleZa.Zapocty.AddPolozkaZapocet,
+                   Function(d)
+                       Find(Of Control)(d, "nm_CastkaCizi").Text = "100"
+                       DirectCast(d, Ixleza.Controls.NForm).ConfirmDialog()
+                       d.Close()
+                       Return True
+                   End Function)
+        Assert.Contains("U závazku musí být částka vždy záporné číslo.", Shown.Single)
+        Assert.Equal(-1210.0, CDbl(Value("SELECT Castka_Pouzita_Cizi FROM DOKLADY_Zapocty WHERE ID_Zapocet=@ID", ID)))
+    End Sub
 End Class
