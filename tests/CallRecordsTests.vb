@@ -6,10 +6,10 @@ Imports Infragistics.Win.UltraWinGrid
 Imports ixleza.callrecords
 
 ''' <summary>
-''' Menu key KONTAKTY_HOVORY (frmCallRecords) through 014's own code on the SQL Server stand-in.
-''' frmCallRecords waits for 046 (its second tab holds 046's ctlPartner), so its first tab, the
-''' list by date (SeznamDatum), is hosted as frmCallRecords hosts it: the list, the search, and
-''' the player that keeps a note on each record.
+''' Menu key KONTAKTY_HOVORY (frmCallRecords) through 014's own code on the SQL Server stand-in:
+''' the list by date (SeznamDatum), hosted as frmCallRecords hosts it, with its search and the
+''' player that keeps a note on each record; and frmCallRecords itself with the list by customer
+''' (SeznamZákazník) on its second tab, where 046's ctlPartner picks the customer.
 ''' </summary>
 <Collection("Start")>
 Public Class CallRecordsTests
@@ -171,6 +171,42 @@ Public Class CallRecordsTests
             ' The player writes the recording beside the program.
             IO.File.Delete(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(SoundPlayer).Assembly.Location), Soubor.ToUpper))
             Value("DELETE PHONE_CallsRecords WHERE ID=@P0; DELETE SYSTEM_KONTAKTY WHERE ID=@P1", ID, Partner)
+            Value("DELETE Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@P0", PBXTypeSetID)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub KONTAKTY_HOVORY_ListByCustomerShowsTheFoundPartnersCalls()
+        Dim Horak = CInt(Value("INSERT INTO SYSTEM_KONTAKTY (NazevFirmy, Je_Provozovna, ID_Vlastnik) VALUES (N'Horák Elektro', 0, 1); SELECT SCOPE_IDENTITY()"))
+        Dim Benes = CInt(Value("INSERT INTO SYSTEM_KONTAKTY (NazevFirmy, Je_Provozovna, ID_Vlastnik) VALUES (N'Beneš Servis', 0, 1); SELECT SCOPE_IDENTITY()"))
+        SetPBXType(PBXInterfaceType.SitelNone)
+        Dim Jeho = AddRecord(Horak, Now, "C:\rec\horak.wav", "777555666", 1)
+        Dim Cizi = AddRecord(Benes, Now, "C:\rec\benes.wav", "777888999", 0)
+        Dim Shown As New List(Of String)
+        Try
+            Using F As New frmCallRecords, Tick As New Timer With {.Interval = 150}
+                AddHandler Tick.Tick, Sub()
+                                          Dim d = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                          If d IsNot Nothing Then Shown.Add(d.Text & ": " & CStr(d.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(d))) : d.Close()
+                                      End Sub
+                Tick.Start()
+                F.Show()
+                Application.DoEvents()
+                Dim Seznam = Find(Of SeznamZákazník)(F, "SeznamZákazník1")
+                ' The customer is found by name in ctlPartner's search field (Enter).
+                Dim Hledat = Find(Of Control)(Seznam, "TxtHledatFirmu")
+                Hledat.Text = "Horák Elektro"
+                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Hledat, {New KeyEventArgs(Keys.Enter)})
+                Application.DoEvents()
+                Tick.Stop()
+                Assert.Empty(Shown)
+                Dim R = Find(Of Core.IxleZaGrid)(Seznam, "grd").Rows.Cast(Of UltraGridRow).ToList
+                Assert.Equal({Jeho}, R.Select(Function(x) CInt(x.Cells("ID").Value)))
+                Assert.Equal("Horák Elektro", R(0).Cells("Nazev").Value)
+                Assert.Equal("Odchozí", R(0).Cells("SmerHovoru").Value)
+            End Using
+        Finally
+            Value("DELETE PHONE_CallsRecords WHERE ID IN (@P0, @P1); DELETE SYSTEM_KONTAKTY WHERE ID IN (@P2, @P3)", Jeho, Cizi, Horak, Benes)
             Value("DELETE Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@P0", PBXTypeSetID)
         End Try
     End Sub

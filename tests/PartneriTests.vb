@@ -6,7 +6,10 @@ Imports Ixleza.Partneri
 
 ''' <summary>
 ''' 046 Partneri's jobs through its own screens on the SQL Server stand-in: the partner list
-''' (KONTAKTY_SEZNAM_ALL) with the card it opens for a new partner, and delete.
+''' (KONTAKTY_SEZNAM_ALL) with the card it opens for a new partner, an edit and delete; the partner
+''' card's contacts, addresses and bank accounts; the licences (KONTAKTY_LICENCE), bonus points
+''' (PREHLED_BONUSY), CRM meetings (KONTAKTY_CRM), supplier priority (SKLAD_PRIORITA_DODAV) and the
+''' contact import (tool ImportKontakty).
 ''' </summary>
 <Collection("Start")>
 Public Class PartneriTests
@@ -28,8 +31,75 @@ Public Class PartneriTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Ixleza.Controls.TSaver.ActiveLanguage = Language
         Value("DELETE FROM GLOBAL_Setting_User WHERE SET_ID=" & SetInsideMainWindow & " AND SET_IDUser=1")
-        Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%'")
+        Const Ours = " IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%')"
+        Value("DELETE FROM GLOBAL_Tasks_Licences WHERE ID_Licence IN (SELECT ID FROM GLOBAL_Tasks WHERE LIC_IDPartner" & Ours & ")")
+        For Each t In {"SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID", "SYSTEM_Kontakty_CislaUctu WHERE KontaktID", "SYSTEM_Kontakty_Settings WHERE IDPartner", "GLOBAL_Tasks WHERE LIC_IDPartner",
+                       "SYSTEM_Kontakty_BonusPoints WHERE ID_Partner", "SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner", "SYSTEM_Kontakty_CRM_Session WHERE IDKontakt"}
+            Value("DELETE FROM " & t & Ours)
+        Next
+        Value("DELETE FROM a_Ciselnik WHERE Val_1 LIKE N'Test 046%'")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%' OR ID_Centraly IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%')")
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Assembly Is GetType(frmPartneri).Assembly).ToList
+            f.Dispose()
+        Next
     End Sub
+
+    Private Shared Function Sql(Text As String, ParamArray Args As Object()) As Object
+        Using cn = Core.NETCore.Database.Connection, cm As New Data.SqlClient.SqlCommand(Text, cn)
+            For i = 0 To Args.Length - 1
+                cm.Parameters.AddWithValue("@P" & i, Args(i))
+            Next
+            Return cm.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function NewPartner(Nazev As String, Optional Dodavatel As Integer = 0, Optional Priorita As Integer = 0) As Integer
+        Return CInt(Sql("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Stat, Je_Provozovna, JeOdberatel, JeDodavatel, JeDodavatel_Priorita) VALUES (@P0, @P1, 0, 1, @P2, @P3); SELECT SCOPE_IDENTITY()",
+                            Nazev, Core.NETCore.WorldRegions.Country.CountryID, Dodavatel, Priorita))
+    End Function
+
+    Private Shared Function Toolbar(Owner As Object, Name As String) As Ixleza.Controls.IToolbar
+        Return DirectCast(Owner.GetType.GetProperty(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Owner), Ixleza.Controls.IToolbar)
+    End Function
+
+    Private Shared Function Rows(Grid As UltraGrid, Column As String, Value As Object) As List(Of UltraGridRow)
+        Return Grid.Rows.Cast(Of UltraGridRow).Where(Function(r) Equals(CStr(r.Cells(Column).Value & ""), CStr(Value))).ToList
+    End Function
+
+    ''' <summary>Runs Action; each modal window that opens meanwhile is handed once to Handle.</summary>
+    Private Shared Sub Dialogs(Action As Action, Handle As Action(Of Form))
+        Dim Seen As New Dictionary(Of Form, Date)
+        Using Tick As New Timer With {.Interval = 150}
+            AddHandler Tick.Tick, Sub()
+                                      Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                      If f Is Nothing Then Return
+                                      If Not Seen.ContainsKey(f) Then
+                                          Seen(f) = Now
+                                          f.BeginInvoke(New MethodInvoker(Sub() Handle(f)))
+                                      ElseIf Now > Seen(f).AddSeconds(5) Then
+                                          ' A window that stays open (its check refused the input) is cancelled.
+                                          f.DialogResult = DialogResult.Abort
+                                      End If
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+    End Sub
+
+    ''' <summary>Pumps messages until the grid shows a row whose Column holds Value (an async load).</summary>
+    Private Shared Function WaitRow(Grid As UltraGrid, Column As String, Value As Object) As UltraGridRow
+        Dim Till = Now.AddSeconds(10)
+        Do While Now < Till
+            Application.DoEvents()
+            If Grid.DisplayLayout.Bands.Count > 0 AndAlso Grid.DisplayLayout.Bands(0).Columns.Exists(Column) Then
+                Dim r = Rows(Grid, Column, Value)
+                If r.Count > 0 Then Return r(0)
+            End If
+            Threading.Thread.Sleep(50)
+        Loop
+        Return Nothing
+    End Function
 
     Private Shared Sub ClickTool(Bar As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager, Key As String)
         GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
@@ -80,12 +150,190 @@ Public Class PartneriTests
             Assert.NotNull(R)
             Dim ID = CInt(R.Cells("ID").Value)
 
+            ' Edit from the list: the card opened for the selected row saves the changed name.
+            F.Grd.Selected.Rows.Clear()
+            R.Selected = True
+            ClickTool(Bar, "Edit")
+            FillAndSaveCard("Test 046 Změněný")
+            Assert.Equal("Test 046 Změněný", Value("SELECT NazevFirmy FROM SYSTEM_Kontakty WHERE ID=@ID", ID))
+
             ClickTool(Bar, "Refresh")
             F.Grd.Selected.Rows.Clear()
-            Row(F, "Test 046 Nový").Selected = True
+            Row(F, "Test 046 Změněný").Selected = True
             Answering(DialogResult.Yes, Sub() ClickTool(Bar, "Delete"))
             Assert.Equal(0, CInt(Value("SELECT COUNT(*) FROM SYSTEM_Kontakty WHERE ID=@ID", ID)))
-            Assert.Null(Row(F, "Test 046 Nový"))
+            Assert.Null(Row(F, "Test 046 Změněný"))
         End Using
+    End Sub
+    <Fact>
+    Public Sub KartaPartnera_ContactAddressAndBankAccountAddedOnIt()
+        Dim P = NewPartner("Test 046 Karta")
+        Dim Email = CInt(Sql("INSERT INTO a_Ciselnik (CiselnikID, Val_1) VALUES (31, N'Test 046 E-mail'); SELECT SCOPE_IDENTITY()"))
+        Dim Shown As New List(Of String)
+        Core.NETCore.Partneri.Partner.GetNew.Open(P, "test")
+        Dim Karta = Application.OpenForms.OfType(Of Karta_Sidlo).Last
+        Dialogs(Sub()
+                    ClickTool(Toolbar(Find(Of AX_Kontakty_Telefony)(Karta, "AX_Kontakty_Telefony1"), "UltraToolbarsManager1"), "Add")
+                    ' The branches' and the bank accounts' tabs load their lists when they are selected.
+                    Dim Tabs = Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(Karta, "tbMain")
+                    Tabs.SelectedTab = Tabs.Tabs("Provozovny")
+                    ClickTool(Toolbar(Find(Of ctlProvozovny)(Karta, "AX_Provozovny1"), "UltraToolbarsManager1"), "Add")
+                    Tabs.SelectedTab = Tabs.Tabs("Obchodni")
+                    ClickTool(Toolbar(Find(Of BankovniUcty)(Karta, "AX_Kontakty_BankUcty1"), "UltraToolbarsManager1"), "Add")
+                End Sub,
+                Sub(d)
+                    Select Case d.GetType.Name
+                        Case "Add_Kontakt"
+                            Dim Typ = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(d, "cboTypZakladni")
+                            Typ.SelectedIndex = Typ.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) Val(i.DataValue & "") = Email)
+                            Find(Of Control)(d, "cboKontakt").Text = "obchod@karta046.cz"
+                        Case "Karta_Provoz"
+                            Find(Of Control)(d, "TxtNazevFirmy").Text = "Test 046 Karta sklad"
+                            Find(Of Control)(d, "txtMesto").Text = "Jihlava"
+                        Case "BankovniUcty_edit"
+                            Find(Of Control)(d, "TxtUcet").Text = "2000145399"
+                            Find(Of Control)(d, "TxtKodBanky").Text = "0800"
+                        Case Else
+                            Shown.Add(d.Text & ": " & CStr(d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(d)))
+                            d.Close()
+                            Return
+                    End Select
+                    Find(Of Button)(d, If(d.GetType.Name = "BankovniUcty_edit", "BtnOk", "BtnOK")).PerformClick()
+                End Sub)
+        Karta.Close()
+        Assert.Empty(Shown)
+        Assert.Equal("obchod@karta046.cz", Sql("SELECT ObsahKontaktu FROM SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID=@P0 AND TypKontaktuID=@P1", P, Email))
+        Assert.Equal("Jihlava", Sql("SELECT Mesto FROM SYSTEM_Kontakty WHERE ID_Centraly=@P0 AND Je_Provozovna=1 AND NazevFirmy=N'Test 046 Karta sklad'", P))
+        Assert.Equal("0800", Sql("SELECT CisloUctu_KodBanky FROM SYSTEM_Kontakty_CislaUctu WHERE KontaktID=@P0 AND CisloUctu_Text=N'2000145399'", P))
+    End Sub
+
+    <Fact>
+    Public Sub Licence_ListedWithTheirCurrentPriceAndPlanAndFoundByCustomer()
+        Dim P = NewPartner("Test 046 Licence")
+        Dim Q = NewPartner("Test 046 Jiný")
+        Dim Add = Function(Partner As Integer, Popis As String) CInt(Sql("INSERT INTO GLOBAL_Tasks (Popis, IDTaskType, LIC_IDPartner, ID_Typ, Den, Hodina, Minuta, Active) VALUES (@P0, 110, @P1, 3, 15, 8, 0, 1); SELECT SCOPE_IDENTITY()", Popis, Partner))
+        Dim L = Add(P, "Test 046 Účetnictví")
+        Dim M = Add(Q, "Test 046 Sklad")
+        Sql("INSERT INTO GLOBAL_Tasks_Licences (ID_Licence, Cena_Celkem_PoSleve, Cena_Celkem_PoSleve_Cizi) VALUES (@P0, 100, 4); INSERT INTO GLOBAL_Tasks_Licences (ID_Licence, Cena_Celkem_PoSleve, Cena_Celkem_PoSleve_Cizi, InvoiceTo) VALUES (@P0, 50, 2, @P1)", L, DateTime.Today.AddDays(-1))
+        Using F As New frmLicenceManager
+            F.Show()
+            Application.DoEvents()
+            Dim Grd = Find(Of Core.IxleZaGrid)(F, "Grd")
+            Dim R = Rows(Grd, "ID", L).Single
+            ' A line invoiced only until yesterday no longer counts.
+            Assert.Equal(100, CDbl(R.Cells("Cena").Value))
+            Assert.Equal("Každý měsíc - 15. v 8 hodin a 0 minut.", R.Cells("Plann").Value)
+            Assert.Single(Rows(Grd, "ID", M))
+
+            Dim Bar = Find(Of Ixleza.Controls.IFormMainBar)(F, "IFormMainBar1")
+            Bar.SearchText = "Test 046 Licence"
+            ' The search button answers a mouse click.
+            GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(All(Bar).OfType(Of Ixleza.Controls.IFormMainBarSearchButton).First, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            Application.DoEvents()
+            Assert.Single(Rows(Grd, "ID", L))
+            Assert.Empty(Rows(Grd, "ID", M))
+        End Using
+    End Sub
+
+    Private Shared Function All(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
+    End Function
+
+    <Fact>
+    Public Sub Bonusy_PointsEarnedUsedAndLeftPerCustomer()
+        Dim P = NewPartner("Test 046 Bonus")
+        Sql("INSERT INTO SYSTEM_Kontakty_Settings (IDPartner, BonusPointsType) VALUES (@P0, 1)", P)
+        Sql("INSERT INTO SYSTEM_Kontakty_BonusPoints (ID_Partner, Points) VALUES (@P0, 100); INSERT INTO SYSTEM_Kontakty_BonusPoints (ID_Partner, Points) VALUES (@P0, 20)", P)
+        Sql("INSERT INTO SYSTEM_Kontakty_BonusPointsUsing (ID_Partner, Points) VALUES (@P0, 30)", P)
+        Using F As New frmBonusPointsFullList
+            F.Show()
+            Dim R = WaitRow(Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1"), "ID", P)
+            Assert.Equal("Obecné nastavení", R.Cells("Vypocet").Value)
+            Assert.Equal(120, CDbl(R.Cells("BodyCelkem").Value))
+            Assert.Equal(90, CDbl(R.Cells("BodyDispozice").Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CRM_MeetingAddedAndListed()
+        Dim P = NewPartner("Test 046 CRM")
+        Dim Typ = CInt(Sql("INSERT INTO a_Ciselnik (CiselnikID, Val_1) VALUES (888, N'Test 046 Schůzka'); SELECT SCOPE_IDENTITY()"))
+        Dim Shown As New List(Of String)
+        Using F As New SeznamCRMJednani
+            F.Show()
+            Application.DoEvents()
+            Dialogs(Sub() ClickTool(Toolbar(F, "UltraToolbarsManager1"), "Add"),
+                    Sub(d)
+                        If TypeOf d Is UI_Seznam Then
+                            ' The partner is picked from the list first.
+                            Dim g = Find(Of Core.IxleZaGrid)(d, "Grd")
+                            Dim Pick = WaitRow(g, "ID", P)
+                            g.Selected.Rows.Clear()
+                            Pick.Selected = True
+                            Find(Of Button)(d, "BtnOK").PerformClick()
+                        ElseIf TypeOf d Is Karta_CRM Then
+                            Dim Combo = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(d, "typkontaktu")
+                            Combo.SelectedIndex = Combo.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) Val(i.DataValue & "") = Typ)
+                            Find(Of Control)(d, "txt_duvod").Text = "nabídka"
+                            Find(Of Control)(d, "txtPoznamky").Text = "Schůzka v Brně"
+                            Find(Of Button)(d, "BtnOK").PerformClick()
+                        Else
+                            Shown.Add(d.Text & ": " & CStr(d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(d)))
+                            d.Close()
+                        End If
+                    End Sub)
+            Assert.Empty(Shown)
+            Dim R = Rows(Find(Of Core.IxleZaGrid)(F, "Grd"), "IDKontakt", P).Single
+            Assert.Equal("Test 046 CRM", R.Cells("Kontakt").Value)
+            Assert.Equal("Test 046 Schůzka (nabídka)", R.Cells("Predmet").Value)
+            Assert.Equal("Schůzka v Brně", R.Cells("Popis").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrioritaDodavatelu_SupplierMovedToTheTopIsSaved()
+        Dim A = NewPartner("Test 046 Dodavatel A", 1, 2)
+        Dim B = NewPartner("Test 046 Dodavatel B", 1, 1)
+        Using F As New FrmNastaveniPriorityDodavatele
+            F.Show()
+            Application.DoEvents()
+            Dim Ctl = Find(Of Dodavatele_Priorita)(F, "Dodavatele_Priorita1")
+            Dim Grd = Find(Of UltraGrid)(Ctl, "Grd")
+            Dim Order = Function() Grd.Rows.Cast(Of UltraGridRow).Select(Function(r) CInt(r.Cells("ID").Value)).Where(Function(i) i = A OrElse i = B).ToList
+            Assert.Equal({A, B}, Order())
+            Grd.Selected.Rows.Clear()
+            Rows(Grd, "ID", B).Single.Selected = True
+            ClickTool(Toolbar(Ctl, "UltraToolbarsManager1"), "ToStart")
+            Assert.Equal({B, A}, Order())
+            Assert.Equal(Grd.Rows.Count + 1, CInt(Sql("SELECT JeDodavatel_Priorita FROM SYSTEM_Kontakty WHERE ID=@P0", B)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ImportKontakty_FileImportedAsPartnersWithContacts()
+        Dim Soubor = System.IO.Path.Combine(System.IO.Path.GetTempPath, "kontakty046.csv")
+        ' The second line ends early: its missing cells import as empty, and no contact is made.
+        System.IO.File.WriteAllText(Soubor, "Nazev;Ulice;Mesto;PSC;ICO;DIC;Email;Telefon" & vbCrLf &
+                                     "Test 046 Import A;Husova 1;Brno;60200;12345678;CZ12345678;info@a046.cz;600111222" & vbCrLf &
+                                     "Test 046 Import B;Dlouhá 5;Praha" & vbCrLf, Text.Encoding.UTF8)
+        Try
+            Dim Pred = CInt(Sql("SELECT COUNT(*) FROM SYSTEM_Kontakty"))
+            Using F As New Import_Kontakty
+                F.Show()
+                Find(Of Core.ctlDataSource)(F, "CtlDataSource1").SelectDataFile(Soubor)
+                For Each m In {"cboNazevFirmy:Nazev", "cboUlice:Ulice", "cboMesto:Mesto", "cboPSC:PSC", "cboICO:ICO", "cboDIC:DIC", "cboEmail1:Email", "cboTelefon1:Telefon"}
+                    Dim Combo = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, m.Split(":"c)(0))
+                    Combo.SelectedIndex = Combo.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) i.DisplayText = m.Split(":"c)(1))
+                Next
+                Find(Of Button)(F, "BtnStart").PerformClick()
+            End Using
+            Assert.Equal(Pred + 2, CInt(Sql("SELECT COUNT(*) FROM SYSTEM_Kontakty")))
+            Dim A = CInt(Sql("SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy=N'Test 046 Import A' AND Mesto=N'Brno' AND ICO='12345678' AND PlatceDPH=1"))
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID=@P0 AND ObsahKontaktu IN ('info@a046.cz', '600111222')", A)))
+            Dim B = CInt(Sql("SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy=N'Test 046 Import B' AND Mesto=N'Praha' AND PSC='' AND PlatceDPH=0"))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID=@P0", B)))
+        Finally
+            System.IO.File.Delete(Soubor)
+        End Try
     End Sub
 End Class

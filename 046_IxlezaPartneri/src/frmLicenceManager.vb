@@ -437,7 +437,7 @@ Public Class frmLicenceManager
         End If
     End Sub
 
-    Private Sub IxlezaCaptionSublist1_OnSearch()
+    Private Sub IxlezaCaptionSublist1_OnSearch() Handles IFormMainBar1.OnSearch
         Me.Nacist()
     End Sub
 

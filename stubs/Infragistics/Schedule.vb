@@ -99,7 +99,7 @@ Namespace Infragistics.Win.UltraWinEditors
             Items.Renumber()
             Dim y = ItemOrigin.Y
             For Each it In Items
-                Dim rb As New RadioButton With {.Text = it.DisplayText, .Tag = it, .AutoSize = True, .Location = New Point(ItemOrigin.X, y)}
+                Dim rb As New RadioButton With {.Text = it.DisplayText, .Tag = it, .AutoSize = True, .Location = New Point(ItemOrigin.X, y), .Checked = it.CheckState = CheckState.Checked}
                 AddHandler rb.CheckedChanged, Sub(s, e)
                                                   If Not _syncing AndAlso CType(s, RadioButton).Checked Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
                                               End Sub

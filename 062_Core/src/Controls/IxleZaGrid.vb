@@ -650,6 +650,9 @@ Public Class IxleZaGrid
 
     Private Sub BindLoaded(ByVal ds As DataSet, ByVal Selection As List(Of Integer))
         RaiseEvent OnAsyncDataLoaded(ds)
+        iDataSet = ds
+        ' InitializeRow, raised while binding, may still fill the rows' display columns.
+        Me.SetDataBinding(ds, ds.Tables(0).TableName)
         If SetDataReadOnly Then
             For Each t As DataTable In ds.Tables
                 For Each c As DataColumn In t.Columns
@@ -657,8 +660,6 @@ Public Class IxleZaGrid
                 Next
             Next
         End If
-        iDataSet = ds
-        Me.SetDataBinding(ds, ds.Tables(0).TableName)
         RefreshSummaries()
         If Selection IsNot Nothing AndAlso Selection.Count > 0 Then SelectIDs(Selection, iLastKeyColumn)
         UpdateInfoPanel()

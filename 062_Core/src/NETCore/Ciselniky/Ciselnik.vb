@@ -14,7 +14,7 @@ Public Class Ciselnik
 
     ''' <summary>
     ''' Naplni combo polozkami ciselniku IDCiselnik (hodnota ID, text Val_Sloupec) a vybere
-    ''' IDVybrana. S PrazdnaPolozka je na zacatku polozka -1 s textem TextPrazdne.
+    ''' IDVybrana (jinak prvni polozku). S PrazdnaPolozka je na zacatku polozka -1 s textem TextPrazdne.
     ''' </summary>
     Public Shared Sub FillList(ByVal IDCiselnik As Integer, ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, Optional ByVal Sloupec As Integer = 1, Optional ByVal IDVybrana As Integer = -1, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal TextPrazdne As String = "", Optional ByVal Razeni As CoreOld.enums_CntrSortType = CoreOld.enums_CntrSortType.None, Optional ByVal Smer As CoreOld.enums_CntrSortOrder = CoreOld.enums_CntrSortOrder.Ascending)
         Dim Poradi As String
@@ -38,6 +38,8 @@ Public Class Ciselnik
             Database.Close(rd, cm)
         End Try
         Cbo.Value = IDVybrana
+        ' Neni-li IDVybrana v seznamu, zustane vybrana prvni polozka: volajici ctou SelectedItem bez kontroly.
+        If Cbo.SelectedItem Is Nothing AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
     End Sub
 
     ''' <summary>

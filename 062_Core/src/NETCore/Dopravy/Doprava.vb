@@ -59,6 +59,8 @@ Public Class Doprava
             Database.Close(rd, cm)
         End Try
         Cbo.Value = IDSelected
+        ' Neni-li IDSelected v seznamu, zustane vybrana prvni polozka (prazdna): volajici ctou SelectedItem.
+        If Cbo.SelectedItem Is Nothing AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
     End Sub
 
 

@@ -21,11 +21,20 @@ Public Class Import
     ''' <summary>Ciselnik druhu kontaktu (telefon, e-mail ...).</summary>
     Public Const CiselnikDruhuKontaktu As Integer = 42
 
-    ''' <summary>Zalozi partnera; vraci jeho ID.</summary>
-    Public Shared Function CreatePartner(ByVal IDVlastnik As Integer, ByVal NazevFirmy As String, ByVal Ulice As String, ByVal Mesto As String, ByVal PSC As String, ByVal IDStat As Integer, ByVal ICO As String, ByVal DIC As String, ByVal ICDPH As String, ByVal Email1 As String, ByVal Email2 As String, ByVal Telefon1 As String, ByVal Telefon2 As String, ByVal Poznamka As String, ByVal PlatceDPH As Boolean, ByVal EshopLogin As String, ByVal EshopHeslo As String) As Integer
-        Dim ID As Integer = Database.NewID("SYSTEM_Kontakty")
-        Dim cm As New SqlCommand("UPDATE SYSTEM_Kontakty SET NazevFirmy=@Nazev, Ulice=@Ulice, Mesto=@Mesto, PSC=@PSC, Stat=@Stat, ICO=@ICO, DIC=@DIC, ICDPH=@ICDPH, PlatceDPH=@Platce, Poznamka_1=@Poznamka, " &
-                                 "Eshop_Login=@Login, Eshop_Heslo=@Heslo, ID_Vlastnik=@Vlastnik, ID_Zavedl=@Zavedl, Je_Provozovna=0, DatumZavedeni=GETDATE() WHERE ID=@ID", Database.Connection)
+    ''' <summary>
+    ''' Zalozi partnera s danym ID (z Database.NewID, nebo ze sloupce souboru: radek s timto ID se
+    ''' zalozi, kdyz jeste neni); vraci jeho ID.
+    ''' </summary>
+    Public Shared Function CreatePartner(ByVal ID As Integer, ByVal NazevFirmy As String, ByVal Ulice As String, ByVal Mesto As String, ByVal PSC As String, ByVal IDStat As Integer, ByVal ICO As String, ByVal DIC As String, ByVal ICDPH As String, ByVal Email1 As String, ByVal Email2 As String, ByVal Telefon1 As String, ByVal Telefon2 As String, ByVal Poznamka As String, ByVal PlatceDPH As Boolean, ByVal EshopLogin As String, ByVal EshopHeslo As String) As Integer
+        Dim cm As New SqlCommand("IF NOT EXISTS (SELECT ID FROM SYSTEM_Kontakty WHERE ID=@ID) BEGIN SET IDENTITY_INSERT SYSTEM_Kontakty ON; INSERT INTO SYSTEM_Kontakty (ID) VALUES (@ID); SET IDENTITY_INSERT SYSTEM_Kontakty OFF END", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+        cm = New SqlCommand("UPDATE SYSTEM_Kontakty SET NazevFirmy=@Nazev, Ulice=@Ulice, Mesto=@Mesto, PSC=@PSC, Stat=@Stat, ICO=@ICO, DIC=@DIC, ICDPH=@ICDPH, PlatceDPH=@Platce, Poznamka_1=@Poznamka, " &
+                                 "Eshop_Login=@Login, Eshop_Heslo=@Heslo, ID_Zavedl=@Zavedl, Je_Provozovna=0, DatumZavedeni=GETDATE() WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@Nazev", NazevFirmy)
             cm.Parameters.AddWithValue("@Ulice", Ulice)
@@ -39,7 +48,6 @@ Public Class Import
             cm.Parameters.AddWithValue("@Poznamka", Poznamka)
             cm.Parameters.AddWithValue("@Login", EshopLogin)
             cm.Parameters.AddWithValue("@Heslo", EshopHeslo)
-            cm.Parameters.AddWithValue("@Vlastnik", If(IDVlastnik > 0, IDVlastnik, -1))
             cm.Parameters.AddWithValue("@Zavedl", CurrentConnection.mdCurrent.User.ID)
             cm.Parameters.AddWithValue("@ID", ID)
             cm.ExecuteNonQuery()

@@ -71,9 +71,12 @@ Public Class UI
         f.Show()
     End Sub
 
-    ''' <summary>Zakladni typy kontaktu (polozky ciselniku 31, jako seznam typu kontaktu), vybrany IDSelected.</summary>
+    ''' <summary>
+    ''' Zakladni typy kontaktu (polozky ciselniku 31, jako seznam typu kontaktu), vybrany IDSelected;
+    ''' prvni polozka -1 (jiny typ, volí se v podrobnem seznamu) je vybrana, kdyz IDSelected mezi nimi neni.
+    ''' </summary>
     Public Shared Sub FillListOfBaseContactTypes(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer)
-        Ciselniky.Ciselnik.FillList(31, Cbo, 1, IDSelected)
+        Ciselniky.Ciselnik.FillList(31, Cbo, 1, IDSelected, True, "")
     End Sub
 
 End Class

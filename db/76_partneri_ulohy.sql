@@ -1,0 +1,67 @@
+-- 046 Partneri: partners' licences (frmLicenceManager: GLOBAL_Tasks of task type 110 with their
+-- licence lines), CRM meetings (Karta_CRM: position and who edited), a contact's main flag
+-- (Add_Kontakt), the partner card's lists of contact persons and warnings, a customer's bonus
+-- profile (frmBonusPointsFullList).
+
+ALTER TABLE GLOBAL_Tasks ADD
+    ID_Ukol int NULL,
+    ID_Typ int NULL,
+    IDTaskType int NULL,
+    LIC_IDPartner int NULL,
+    LIC_IDMena int NULL
+GO
+
+CREATE TABLE GLOBAL_Tasks_Licences (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Licence int NULL,
+    Cena_Celkem_PoSleve float NULL,
+    Cena_Celkem_PoSleve_Cizi float NULL,
+    InvoiceTo datetime NULL
+)
+GO
+
+ALTER TABLE SYSTEM_Kontakty_CRM_Session ADD
+    Latitude float NULL,
+    Longitude float NULL,
+    IDUzivatelEdit int NULL
+GO
+
+ALTER TABLE SYSTEM_Kontakty_SeznamKontaktu ADD
+    Je_Hlavni int NULL
+GO
+
+ALTER TABLE SYSTEM_Kontakty_Osoby ADD
+    Pohlavi int NULL,
+    ID_Funkce int NULL,
+    ID_Oddeleni int NULL
+GO
+
+ALTER TABLE SYSTEM_Kontakty_Vystrahy ADD
+    Datum datetime NULL
+GO
+
+ALTER TABLE SYSTEM_Kontakty_Settings ADD
+    BonusPointsProfil int NULL
+GO
+
+-- Transport services offered on a branch card (Doprava.ListOfDopravniSluzby leaves out barred ones).
+ALTER TABLE DOPRAVA_CIS_SkupinyDoprav ADD
+    Zakazat int NULL
+GO
+
+-- A branch's own settings (Karta_Provoz): individual prices, GEIS carrier options, destination station.
+ALTER TABLE SYSTEM_Kontakty ADD
+    Price_EnableCustom int NULL,
+    GEIS_D12 int NULL,
+    GEIS_SMSAvizo int NULL,
+    GEIS_TelAvizo int NULL,
+    dpr_StaniceUrceni nvarchar(200) NULL
+GO
+
+-- A head office's branches as its card lists them (ctlProvozovny).
+CREATE VIEW std_AdresniKarta_Zaklad_Provozovny AS
+SELECT K.ID, K.ID_Centraly, K.NazevFirmy AS Nazev_Provozovny, K.Ulice AS Adresa_Ulice, K.Mesto AS Adresa_Mesto,
+       S.Val_1 AS Adresa_Stat, K.Poznamka_1
+FROM SYSTEM_Kontakty K LEFT JOIN a_Ciselnik S ON S.ID = K.Stat
+WHERE K.Je_Provozovna = 1
+GO
