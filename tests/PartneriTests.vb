@@ -165,6 +165,7 @@ Public Class PartneriTests
             Assert.Null(Row(F, "Test 046 Změněný"))
         End Using
     End Sub
+
     <Fact>
     Public Sub KartaPartnera_ContactAddressAndBankAccountAddedOnIt()
         Dim P = NewPartner("Test 046 Karta")
