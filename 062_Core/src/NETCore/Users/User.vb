@@ -253,7 +253,6 @@ Public Class User
         Administrator = Plny_pristup
         DataCentrala = Plny_pristup
         NeoverovatPrideleneStredisko = Plny_pristup
-        NeoverovatVlastni = Plny_pristup
         OverovatVse = Plny_pristup
         VidiVse = Plny_pristup
         Vse = Plny_pristup
@@ -295,6 +294,8 @@ Public Class User
         SameUser = 40
         SameStredisko = 41
         OwnStredisko = 42
+        ''' <summary>Jen vlastni kontakty a centraly vlastnich provozoven (ctlPartner: volba 50).</summary>
+        NeoverovatVlastni = 50
         Admin = Plny_pristup
         ''' <summary>Prehledy zavazku a pohledavek: ridici vidi vse; oblastni reditel doklady svych
         ''' partneru; vedouci strediska, spravce stredisek, poverena provozovna a pripojena strediska
