@@ -2,7 +2,7 @@ Imports Core.NETCore.UI
 Imports Core.NETCore.Types
 Imports Core.NETCore
 Imports Core.NETCore.UserInterface
-Imports Core.NETCore.Translator
+Imports Core.Translator
 
 ''' <summary>
 ''' Lists supplier shipments. iIDKontakt set to -1 shows every supplier; any other value limits the

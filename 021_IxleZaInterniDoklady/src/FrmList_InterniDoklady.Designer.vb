@@ -8,7 +8,7 @@ Partial Public Class FrmList_InterniDoklady
         MyBase.Dispose(disposing)
     End Sub
 
-    Friend WithEvents Synaptic_Banka_OstatniDoklady1 As Synaptic_Banka_InterniDoklady
+    Friend WithEvents Synaptic_Banka_OstatniDoklady1 As Ralrolix_Banka_InterniDoklady
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -18,7 +18,7 @@ Partial Public Class FrmList_InterniDoklady
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Synaptic_Banka_OstatniDoklady1 = New IxleZa.InterniDoklady.Synaptic_Banka_InterniDoklady()
+        Me.Synaptic_Banka_OstatniDoklady1 = New IxleZa.InterniDoklady.Ralrolix_Banka_InterniDoklady()
         Me.SuspendLayout()
         '
         'Synaptic_Banka_OstatniDoklady1

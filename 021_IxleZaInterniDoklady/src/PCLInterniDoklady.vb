@@ -22,7 +22,7 @@ Public Class PCLInterniDoklady
    
 
     ' Vrací ID nového dokladu
-    Public Function Add() As Integer
+    Public Overrides Function Add() As Integer
 
         ' The record is created before the form exists, so the form receives the new ID.
         Dim idNovehoDokladu As Integer = InterniDoklad.Create(-1, "")
@@ -36,7 +36,7 @@ Public Class PCLInterniDoklady
 
 
     ' Otevrení interního dokladu
-    Public Sub Open(ID As Integer)
+    Public Overrides Sub Open(ID As Integer)
         ' Otevre nove okno s doklade
         Dim doklad As New FrmInterniDoklad(ID, False)
         FormManager.ShowInWindow(doklad, Nothing)

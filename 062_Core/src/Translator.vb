@@ -76,6 +76,13 @@ Public Class Translator
         End Try
     End Function
 
+    ''' <summary>
+    ''' Text oznaceny &lt;ZS&gt;...&lt;CS&gt; prelozeny slovnikem TSaver (bez znacek).
+    ''' </summary>
+    Public Shared Function LocalizedString(ByVal Text As String) As String
+        Return Ixleza.Controls.TSaver.TranslateObject(Text.Replace("<ZS>", "").Replace("<CS>", ""))
+    End Function
+
     ''' <summary>SQL vyraz: Ano/Ne podle hodnoty Vyraz (1 = Ano), pojmenovany Alias.</summary>
     Public Shared Function TSQLYesNo(ByVal Vyraz As String, ByVal [Alias] As String) As String
         Return "CASE WHEN " & Vyraz & "=1 THEN N'" & Ixleza.Controls.TSaver.TranslateObject("Ano") & "' ELSE N'" & Ixleza.Controls.TSaver.TranslateObject("Ne") & "' END AS [" & [Alias] & "]"

@@ -41,6 +41,8 @@ Public Class ExchangeRates
         GetPurchasePrice = BuyPriceCalculation
         ProductPrice = SellPriceCalculation
         Concurence_fromCurrency_ToForMat = ConcurencyPriceCalculation
+        ' The use that the internal documents (021) name for their rate.
+        eu_Uzivatel = InternalDocument
     End Enum
 
     ''' <summary>

@@ -75,5 +75,19 @@ Public Class UI
         End Try
         Return t
     End Function
+
+    ''' <summary>Likvidace dokladu ID: okno se zapisy deniku (Ucto_Denik_Likvidace); Modalne jako dialog.</summary>
+    Public Shared Sub ViewLikvidace(ByVal ID As Integer, ByVal Typ As Enums.TypVazbyDeniku, ByVal Modalne As Boolean)
+        Dim f As New Form With {.Text = "Likvidace dokladu", .ClientSize = New Size(700, 400), .StartPosition = FormStartPosition.CenterScreen}
+        Dim l As New GUI.Ucto_Denik_Likvidace With {.Dock = DockStyle.Fill}
+        f.Controls.Add(l)
+        l.Nacist(ID, Typ)
+        If Modalne Then
+            f.ShowDialog()
+            f.Dispose()
+        Else
+            f.Show()
+        End If
+    End Sub
 End Class
 End Namespace

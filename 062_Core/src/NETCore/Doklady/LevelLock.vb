@@ -8,6 +8,9 @@ Namespace NETCore.Doklady
 Public Class LevelLock
     Public Enum LevelLockLevels
         LedgerRelease = 6
+        Level4_Uzamceno = 4
+        Level6_Uzamceno = 6
+        Level7_Uzamceno = 7
     End Enum
 
     Public Shared Function LockState(ByVal IDDoklad As Integer, ByVal Level As LevelLockLevels) As Boolean

@@ -76,5 +76,13 @@ Public Class UI
         Ciselniky.Ciselnik.FillList(31, Cbo, 1, IDSelected)
     End Sub
 
+
+    ''' <summary>
+    ''' Formy uhrady (DOKLADY_CIS_FormyUhrady); vybrana IDSelected, neni-li v seznamu, prvni forma.
+    ''' </summary>
+    Public Shared Sub FillListOfPaymentOptions(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer, ByVal Typ As Payments.Enums.PaymentTypes, ByVal IDPartner As Integer, ByVal Text As String)
+        Naplnit(Cbo, New SqlCommand("SELECT ID, FormaUhrady FROM DOKLADY_CIS_FormyUhrady ORDER BY ID", Database.Connection), IDSelected, False)
+        If Cbo.SelectedItem Is Nothing AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
+    End Sub
 End Class
 End Namespace

@@ -11,5 +11,10 @@ Public Class FormManager
         If OwnerForm Is Nothing OrElse OwnerForm Is Form Then Form.Show() Else Form.Show(OwnerForm)
     End Sub
 
+    ''' <summary>Okno casti ve vlastnim okne (jako Show).</summary>
+    Public Shared Sub ShowInWindow(ByVal Form As Form, ByVal Owner As Object)
+        Show(Form, Owner)
+    End Sub
+
 End Class
 End Namespace

@@ -235,6 +235,8 @@ Public Class User
         Licence = 9
         PrehledZavazky = 10
         PrehledPohledavky = 11
+        ''' <summary>Interni doklady (021).</summary>
+        Doklad_InternDoklad = 12
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -303,6 +305,14 @@ Public Class User
         OvlastniSpravceStredisek = 46
         PverenaProvozovna = 47
         PripojenaStrediska = 48
+        ''' <summary>Interni doklady (021): vse; doklady vlastnich partneru; strediska sezeni (s pripojenymi);
+        ''' strediska uzivatele (s pripojenymi).</summary>
+        Internal_All = Plny_pristup
+        Internal_All_PartneriMini = 49
+        Internal_My = 50
+        Internal_My_Partneri = 51
+        Internal_Owner_All = 52
+        Internal_Owner_My_Partneri = 53
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

@@ -29,5 +29,7 @@ Public Enum AttachDocType
     Prijmovy_pokladní_dokald = 7
     PrijmovyDoklad = 7
     VydajovyPokladni_doklad = 7
+    ''' <summary>Prilohy interniho dokladu (seznam internich dokladu cte prilohy typu 8).</summary>
+    InterniDoklad = 8
 End Enum
 End Namespace

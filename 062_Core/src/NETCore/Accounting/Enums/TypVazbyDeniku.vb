@@ -4,5 +4,8 @@ Namespace NETCore.Accounting.Enums
 ''' </summary>
 Public Enum TypVazbyDeniku
     FinancniCeny = 0
+    ''' <summary>Doklad (DOKLADY.ID), i interni doklad.</summary>
+    Doklad = FinancniCeny
+    InterniDoklad = FinancniCeny
 End Enum
 End Namespace

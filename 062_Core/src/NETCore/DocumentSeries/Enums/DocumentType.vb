@@ -6,5 +6,7 @@ Public Enum DocumentType
     NakladoveListDoprava = 800001
     Code_NakladovyListPokladnySkladovy = 800002
     Synaptic_Prevod = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Prevod
+    ''' <summary>Zasilka dodavateli (002): rada reklamaci dodavatelum.</summary>
+    Complaint_Supplier = Core.[Shared].DocumentSeries.Enums.DocumentType.Reklamace_Dodavatel
 End Enum
 End Namespace

@@ -20,5 +20,33 @@ Public Class InterniDoklad
             Database.Close(Cmd)
         End Try
     End Function
+
+    Private Shared iInterface As IxlezaInterface_InterniDoklady = Nothing
+
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_InterniDoklady)
+        iInterface = Value
+    End Sub
+
+    ''' <summary>Rozhrani, ktere predal MapClasses (pridani a otevreni dokladu).</summary>
+    Public Shared ReadOnly Property GetNew As IxlezaInterface_InterniDoklady
+        Get
+            Return iInterface
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Odstrani interni doklad i s jeho zapisy v deniku; vraci True, byl-li doklad odstranen.
+    ''' </summary>
+    Public Shared Function Delete(ByVal ID As Integer) As Boolean
+        Dim Cmd As New SqlCommand("DELETE FROM UCTO_Denik WHERE ID_Doklad=@ID", Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@ID", ID)
+            Cmd.ExecuteNonQuery()
+            Cmd.CommandText = "DELETE FROM DOKLADY WHERE ID=@ID AND ID_TypDokladu=8"
+            Return Cmd.ExecuteNonQuery() > 0
+        Finally
+            Database.Close(Cmd)
+        End Try
+    End Function
 End Class
 End Namespace

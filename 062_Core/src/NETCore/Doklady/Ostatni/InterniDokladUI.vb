@@ -31,5 +31,24 @@ Public Class InterniDokladUI
             Return CType(l.SelectedItem, KeyValuePair(Of Integer, String)).Key
         End Using
     End Function
+
+    ''' <summary>
+    ''' Naplni Cbo druhy internich dokladu (DOKLADY_CIS_InterniDoklady); vybrany je IDVybrany, neni-li
+    ''' v seznamu, prvni druh.
+    ''' </summary>
+    Public Shared Sub FillListOfInternalDocType(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDVybrany As Integer)
+        Cbo.Items.Clear()
+        Dim cm As New SqlCommand("SELECT ID, Nazev FROM DOKLADY_CIS_InterniDoklady ORDER BY Nazev", Database.Connection)
+        Dim rd As SqlDataReader = cm.ExecuteReader
+        Try
+            While rd.Read
+                Cbo.Items.Add(CInt(rd("ID")), Trim(rd("Nazev") & ""))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Cbo.Value = IDVybrany
+        If Cbo.SelectedItem Is Nothing AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
+    End Sub
 End Class
 End Namespace

@@ -25,5 +25,7 @@ Public Enum UserTypes
     Personal = All
     ''' <summary>Zamestnanci, jako Employee.</summary>
     Zam = Employee
+    ''' <summary>Osoby, jako All.</summary>
+    Osoba = All
 End Enum
 End Namespace
