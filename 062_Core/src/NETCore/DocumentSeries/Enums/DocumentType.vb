@@ -8,5 +8,7 @@ Public Enum DocumentType
     Synaptic_Prevod = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Prevod
     ''' <summary>Zasilka dodavateli (002): rada reklamaci dodavatelum.</summary>
     Complaint_Supplier = Core.[Shared].DocumentSeries.Enums.DocumentType.Reklamace_Dodavatel
+    ''' <summary>Interni doklad (InterniDoklad.Create).</summary>
+    InterniDoklad = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_interni
 End Enum
 End Namespace

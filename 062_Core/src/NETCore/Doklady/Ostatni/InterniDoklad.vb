@@ -5,16 +5,19 @@ Namespace NETCore.Doklady.Ostatni
 ''' </summary>
 Public Class InterniDoklad
     ''' <summary>
-    ''' Zalozi interni doklad druhu IDTyp (-1 = bez druhu) s dnesnim datem, poznamkou a prihlasenym
-    ''' uzivatelem; vraci jeho ID.
+    ''' Zalozi interni doklad druhu IDTyp (-1 = bez druhu) s dnesnim datem, poznamkou, prihlasenym
+    ''' uzivatelem, strediskem relace, cislem z rady internich dokladu, v hlavni mene; vraci jeho ID.
     ''' </summary>
     Public Shared Function Create(ByVal IDTyp As Integer, ByVal Poznamka As String) As Integer
-        Dim Cmd As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_TypIntDokladu, Datum, Poznamka, ID_Uzivatel) VALUES (8, @IDTyp, @Datum, @Poznamka, @IDUzivatel); SELECT SCOPE_IDENTITY()", Database.Connection)
+        Dim Cmd As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_TypIntDokladu, Datum, Poznamka, ID_Uzivatel, ID_Stredisko, Cislo_Dokladu, ID_Mena, ID_Mena_Cizi, Kurz, Je_Zahranicni) VALUES (8, @IDTyp, @Datum, @Poznamka, @IDUzivatel, @IDStredisko, @Cislo, @IDMena, @IDMena, 1, 0); SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
             Cmd.Parameters.AddWithValue("@IDTyp", If(IDTyp > 0, CObj(IDTyp), DBNull.Value))
             Cmd.Parameters.AddWithValue("@Datum", Now.Date)
             Cmd.Parameters.AddWithValue("@Poznamka", Poznamka)
             Cmd.Parameters.AddWithValue("@IDUzivatel", CurrentConnection.mdCurrent.User.ID)
+            Cmd.Parameters.AddWithValue("@IDStredisko", CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko)
+            Cmd.Parameters.AddWithValue("@IDMena", Global.Core.NETCore.WorldRegions.Currency.Currency.ID)
+            Cmd.Parameters.AddWithValue("@Cislo", DocumentSeries.Series.GetFinalSeries(CurrentConnection.mdCurrent.GetCurrentSessionInfo, DocumentSeries.Enums.DocumentType.InterniDoklad).Number)
             Return CInt(Val(Cmd.ExecuteScalar & ""))
         Finally
             Database.Close(Cmd)
