@@ -1,0 +1,141 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+Imports IxleZa.Zasilky
+
+''' <summary>
+''' 002 Zasilky on the SQL Server stand-in: the list of shipments to suppliers
+''' (Seznam_Zasilky_Udodavatele with its Zasilky_Dodavatel list; no menu key or document part in
+''' the build opens it) and the shipment dialog its toolbar opens for a new shipment and an
+''' existing one (SupplierShipmentManager.Add and Open).
+''' </summary>
+<Collection("Start")>
+Public Class ZasilkyTests
+    Implements IDisposable
+
+    Private ReadOnly PartnerA, PartnerB As Integer
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        Core.NETCore.Partneri.Partner.SetNew(Ixleza.Partneri.PCLInterface_Partneri.GetNew)
+        ' 002's messages are held per language (cs, pl, ...).
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        PartnerA = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu) VALUES (N'Test 002 Alfa', 0); SELECT SCOPE_IDENTITY()"))
+        PartnerB = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu) VALUES (N'Test 002 Beta', 0); SELECT SCOPE_IDENTITY()"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
+        For Each f In Application.OpenForms.Cast(Of Form).ToList
+            If f.GetType.Assembly Is GetType(Seznam_Zasilky_Udodavatele).Assembly Then f.Dispose()
+        Next
+        Value("DELETE FROM ZASILKY_DODAVATEL WHERE ID_Kontakt IN (" & PartnerA & "," & PartnerB & ") OR Poznamka LIKE N'Test 002%'")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID IN (" & PartnerA & "," & PartnerB & ")")
+    End Sub
+
+    Private Shared Sub ClickTool(Owner As Control, Key As String)
+        Dim Bar = DirectCast(Owner.GetType.GetProperty("UltraToolbarsManager1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Owner), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+        GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action (which opens modal windows) while a timer hands the top modal window to Handle
+    ''' with the number of times it has been handed (1 the first time); Handle returns a button to
+    ''' click once the timer is done, or Nothing.
+    ''' </summary>
+    Private Shared Sub Driving(Handle As Func(Of Form, Integer, Button), Action As Action)
+        Dim Seen As New Dictionary(Of Form, Integer)
+        Using Tick As New Timer With {.Interval = 150}
+            AddHandler Tick.Tick, Sub()
+                                      Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                      If f Is Nothing Then Exit Sub
+                                      Seen(f) = If(Seen.ContainsKey(f), Seen(f), 0) + 1
+                                      Dim b = Handle(f, Seen(f))
+                                      If b IsNot Nothing Then f.BeginInvoke(New Action(AddressOf b.PerformClick))
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+    End Sub
+
+    ''' <summary>Fills the shipment dialog: the supplier (none for 0), its number, the note; returns its OK button.</summary>
+    Private Shared Function Vyplnit(D As Form, IDPartner As Integer, CisloDod As String, Poznamka As String) As Button
+        If IDPartner > 0 Then Find(Of Ixleza.Partneri.ctlPartner)(D, "AX_Zakaznik1").IDKontakt = IDPartner
+        Find(Of Control)(D, "TxtCisloDodavatele").Text = CisloDod
+        Find(Of Control)(D, "TytPoznamka").Text = Poznamka
+        Return Find(Of Button)(D, "BtnOK")
+    End Function
+
+    Private Shared Function Zasilka(Poznamka As String) As Integer
+        Return CInt(Value("SELECT isnull(MAX(ID),0) FROM ZASILKY_DODAVATEL WHERE Poznamka=N'" & Poznamka & "'"))
+    End Function
+
+    Private Shared Function Row(Grd As UltraGrid, ID As Integer) As UltraGridRow
+        Return Grd.Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) CInt(r.Cells("ID").Value) = ID)
+    End Function
+
+    <Fact>
+    Public Sub ZasilkyDodavatelum_ListNewAndEdit()
+        Using F As New Seznam_Zasilky_Udodavatele
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Zasilky_Dodavatel)(F, "Zasilky_Dodavatel1")
+            Dim Grd = Find(Of UltraGrid)(Seznam, "Grd")
+
+            Driving(Function(d, n) If(n = 1, Vyplnit(d, PartnerA, "DOD-1", "Test 002 první"), Nothing), Sub() ClickTool(Seznam, "Add"))
+            Driving(Function(d, n) If(n = 1, Vyplnit(d, PartnerB, "DOD-2", "Test 002 druhá"), Nothing), Sub() ClickTool(Seznam, "Add"))
+            Dim Prvni = Zasilka("Test 002 první"), Druha = Zasilka("Test 002 druhá")
+            ' Saved as valid shipments of the session's centre and user, each with its number.
+            Assert.Equal("DOD-1", CStr(Value("SELECT Cislo_Dod FROM ZASILKY_DODAVATEL WHERE ID=@ID AND Valid=1 AND ID_Stredisko=1 AND ID_Uzivatel=1 AND ID_Kontakt=" & PartnerA & " AND Cislo<>''", Prvni)))
+            Assert.Equal("DOD-2", CStr(Value("SELECT Cislo_Dod FROM ZASILKY_DODAVATEL WHERE ID=@ID AND ID_Kontakt=" & PartnerB, Druha)))
+
+            Seznam.Nacist()
+            Assert.Equal("Test 002 Alfa", CStr(Row(Grd, Prvni).Cells("Nazev_Firmy").Value).Trim)
+            Assert.Equal("NE", CStr(Row(Grd, Druha).Cells("Odeslano_Dod").Value))
+
+            ' Edit: the first shipment opens with its supplier's number and saves the new one.
+            Grd.Selected.Rows.Clear()
+            Row(Grd, Prvni).Selected = True
+            Dim Puvodni As String = Nothing
+            Driving(Function(d, n)
+                        If n > 1 Then Return Nothing
+                        Puvodni = Find(Of Control)(d, "TxtCisloDodavatele").Text
+                        Return Vyplnit(d, 0, "DOD-1b", "Test 002 první")
+                    End Function, Sub() ClickTool(Seznam, "Edit"))
+            Assert.Equal("DOD-1", Puvodni)
+            Assert.Equal("DOD-1b", CStr(Value("SELECT Cislo_Dod FROM ZASILKY_DODAVATEL WHERE ID=@ID AND ID_Kontakt=" & PartnerA, Prvni)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewShipment_WithoutSupplier_IsRefusedAndCancelRemovesIt()
+        Using F As New Seznam_Zasilky_Udodavatele
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Zasilky_Dodavatel)(F, "Zasilky_Dodavatel1")
+            Dim Zpravy, ID As Integer
+            Driving(Function(d, n)
+                        If TypeOf d IsNot Add_Zasilka_Dodavatel Then
+                            ' The check's message: answered, the dialog stays open.
+                            If n = 1 Then Zpravy += 1 : d.DialogResult = DialogResult.OK
+                            Return Nothing
+                        End If
+                        If n = 1 Then
+                            ID = CInt(Value("SELECT MAX(ID) FROM ZASILKY_DODAVATEL"))
+                            Return Vyplnit(d, 0, "DOD-3", "Test 002 bez dodavatele")
+                        End If
+                        ' Storno once the message has been answered.
+                        Return If(Zpravy = 1 AndAlso n = 3, Find(Of Button)(d, "BtnStorno"), Nothing)
+                    End Function, Sub() ClickTool(Seznam, "Add"))
+            Assert.Equal(1, Zpravy)
+            Assert.Equal(0, CInt(Value("SELECT COUNT(*) FROM ZASILKY_DODAVATEL WHERE ID=@ID", ID)))
+        End Using
+    End Sub
+End Class
