@@ -78,7 +78,10 @@ CREATE TABLE DOKLADY_InterniDoklady_Predkontace (
 )
 GO
 
+-- The journal row's link to an entry (Prouctovat writes it), in the journal and its archive alike.
 ALTER TABLE UCTO_Denik ADD ID_Zadani int NULL
+GO
+ALTER TABLE UCTO_Denik_Archiv ADD ID_Zadani int NULL
 GO
 
 -- Exchange rates by use (038 ExchangeRates, which the card asks on a new issue date or currency):
