@@ -34,7 +34,10 @@ Public Class ZasilkyTests
         For Each f In Application.OpenForms.Cast(Of Form).ToList
             If f.GetType.Assembly Is GetType(Seznam_Zasilky_Udodavatele).Assembly Then f.Dispose()
         Next
+        Value("DELETE FROM ZASILKY_DODAVATEL_Polozky WHERE ID_Zasilka IN (SELECT ID FROM ZASILKY_DODAVATEL WHERE ID_Kontakt IN (" & PartnerA & "," & PartnerB & "))")
         Value("DELETE FROM ZASILKY_DODAVATEL WHERE ID_Kontakt IN (" & PartnerA & "," & PartnerB & ") OR Poznamka LIKE N'Test 002%'")
+        Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt IN (" & PartnerA & "," & PartnerB & ")")
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'P002-A'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID IN (" & PartnerA & "," & PartnerB & ")")
     End Sub
 
@@ -136,6 +139,42 @@ Public Class ZasilkyTests
                     End Function, Sub() ClickTool(Seznam, "Add"))
             Assert.Equal(1, Zpravy)
             Assert.Equal(0, CInt(Value("SELECT COUNT(*) FROM ZASILKY_DODAVATEL WHERE ID=@ID", ID)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShipmentItem_TakesTheSuppliersCodeOfTheProduct()
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_MJ_Zakladni, ID_Parent) VALUES (N'P002-A', 3, -1); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SYSTEM_Kontakty_Cross (ID_Kontakt, ID_Produkt, Cizi_Kod, Cizi_Nazev) VALUES (" & PartnerA & ", @ID, N'ALFA-77', N'Ložisko Alfa')", Produkt)
+        Using F As New Seznam_Zasilky_Udodavatele
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Zasilky_Dodavatel)(F, "Zasilky_Dodavatel1")
+            Dim Polozka As Boolean, Zpravy As Integer
+            Driving(Function(d, n)
+                        If TypeOf d Is Add_Zasilka_Dodavatel Then
+                            ' The shipment to supplier A: an item is added from its items' toolbar, then OK.
+                            If n = 1 Then
+                                Vyplnit(d, PartnerA, "DOD-4", "Test 002 s položkou")
+                                Dim Polozky = Find(Of Zasilky_Dodavatel_Polozky_Zbozi)(d, "Zasilky_Dodavatel_Polozky_Zbozi1")
+                                d.BeginInvoke(New Action(Sub() ClickTool(Polozky, "Add")))
+                            End If
+                            Return If(Polozka AndAlso n = 3, Find(Of Button)(d, "BtnOK"), Nothing)
+                        ElseIf TypeOf d Is Add_ZASILKY_DODAVATEL_Polozka Then
+                            If n > 1 Then Return Nothing
+                            ' The product found by its code (Enter), as the item's product picker does.
+                            Dim Kod = Find(Of Core.NETCore.Produkty.ActiveXControls.Polozka_Produkt)(d, "Polozka_Produkt1").txt_KodZbozi
+                            Kod.Text = "P002-A"
+                            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Kod, {New KeyEventArgs(Keys.Enter)})
+                            Polozka = True
+                            Return Find(Of Button)(d, "BtnOK")
+                        End If
+                        If n = 1 Then Zpravy += 1 : d.DialogResult = DialogResult.OK
+                        Return Nothing
+                    End Function, Sub() ClickTool(Seznam, "Add"))
+            Assert.Equal(0, Zpravy)
+            Dim ID = Zasilka("Test 002 s položkou")
+            Assert.Equal("ALFA-77", CStr(Value("SELECT Cizi_Kod FROM ZASILKY_DODAVATEL_Polozky WHERE ID_Zasilka=@ID AND ID_Produkt=" & Produkt, ID)))
         End Using
     End Sub
 End Class
