@@ -177,4 +177,32 @@ Public Class ZasilkyTests
             Assert.Equal("ALFA-77", CStr(Value("SELECT Cizi_Kod FROM ZASILKY_DODAVATEL_Polozky WHERE ID_Zasilka=@ID AND ID_Produkt=" & Produkt, ID)))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NewShipment_MarkedSentWithThePassword_ListsAsSent()
+        Using F As New Seznam_Zasilky_Udodavatele
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Zasilky_Dodavatel)(F, "Zasilky_Dodavatel1")
+            Dim Potvrzeno, Ulozeno As Boolean
+            Driving(Function(d, n)
+                        If TypeOf d Is Add_Zasilka_Dodavatel Then
+                            If n = 1 Then Vyplnit(d, PartnerB, "DOD-5", "Test 002 odeslaná") : Return Find(Of Button)(d, "BtnZamek")
+                            If Potvrzeno AndAlso Not Ulozeno Then Ulozeno = True : Return Find(Of Button)(d, "BtnOK")
+                        ElseIf TypeOf d Is FrmZamek Then
+                            If n = 1 Then Return Find(Of Button)(d, "BtnZamk")
+                        ElseIf n = 1 Then
+                            ' Core's password confirmation: the user's password, OK.
+                            d.Controls.OfType(Of TextBox).First.Text = "admin"
+                            Potvrzeno = True
+                            Return d.Controls.OfType(Of Button).First(Function(b) b.Text = "OK")
+                        End If
+                        Return Nothing
+                    End Function, Sub() ClickTool(Seznam, "Add"))
+            Dim ID = Zasilka("Test 002 odeslaná")
+            Assert.Equal(1, CInt(Value("SELECT COUNT(*) FROM ZASILKY_DODAVATEL WHERE ID=@ID AND Podepsano=1 AND Odeslano=1 AND Podepsano_IDUzivatel=1 AND Valid=1", ID)))
+            Seznam.Nacist()
+            Assert.Equal("ANO", CStr(Find(Of UltraGrid)(Seznam, "Grd").Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID).Cells("Odeslano_Dod").Value))
+        End Using
+    End Sub
 End Class
