@@ -7,7 +7,7 @@
 -- (Podpis_LEVELn with who and when), the supplier's address (ImportInfoDodavatel), a factoring's
 -- second amount and currency and its fee.
 ALTER TABLE DOKLADY ADD
-    Datum_Vytvoreni datetime NULL,
+    Datum_Vytvoreni datetime NULL DEFAULT getdate(),
     Datum_Odeslani datetime NULL,
     ID_TypZapoctu int NULL,
     ID_Obsah int NULL,

@@ -42,6 +42,8 @@ Public Class ExchangeRates
         ProductPrice = SellPriceCalculation
         Concurence_fromCurrency_ToForMat = ConcurencyPriceCalculation
         Default_AutoMLOKdePrvnimZnakuJeHlavniMena = _base
+        ' The use that the internal documents (021) name for their rate.
+        eu_Uzivatel = InternalDocument
     End Enum
 
     ''' <summary>

@@ -13,6 +13,9 @@ Public Class LevelLock
         LEVEL_KONTROLA_FAKTURY = 4
         LEVEL_ZAUCTOVANI_FAKTURY = 6
         LEVEL_SCHVALENI_UHRADY = 7
+        Level4_Uzamceno = 4
+        Level6_Uzamceno = 6
+        Level7_Uzamceno = 7
     End Enum
 
     Public Shared Function LockState(ByVal IDDoklad As Integer, ByVal Level As LevelLockLevels) As Boolean

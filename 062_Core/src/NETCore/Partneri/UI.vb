@@ -39,10 +39,11 @@ Public Class UI
 
     ''' <summary>
     ''' Formy uhrady (DOKLADY_CIS_FormyUhrady); vybrana IDSelected, neni-li zadna (pod 1), forma
-    ''' Typ. IDPartner a Prazdny se nepouzivaji.
+    ''' Typ, neni-li ani ta v seznamu, prvni forma. IDPartner a Prazdny se nepouzivaji.
     ''' </summary>
     Public Shared Sub FillListOfPaymentOptions(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer, ByVal Typ As Payments.Enums.PaymentTypes, ByVal IDPartner As Integer, ByVal Prazdny As String)
         Naplnit(Cbo, New SqlCommand("SELECT ID, FormaUhrady FROM DOKLADY_CIS_FormyUhrady ORDER BY ID", Database.Connection), If(IDSelected > 0, IDSelected, CInt(Typ)), False)
+        If Cbo.SelectedItem Is Nothing AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
     End Sub
 
     ''' <summary>Skupiny objednavek (SYSTEM_Kontakty_SkupinyObjednavek), s prazdnou polozkou.</summary>
@@ -86,6 +87,7 @@ Public Class UI
     Public Shared Sub FillListOfBaseContactTypes(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer)
         Ciselniky.Ciselnik.FillList(31, Cbo, 1, IDSelected, True, "")
     End Sub
+
 
 End Class
 End Namespace

@@ -238,6 +238,8 @@ Public Class User
         ''' <summary>Doklady (zapocty ...).</summary>
         Doklady = 12
         Factoring = 13
+        ''' <summary>Interni doklady (021).</summary>
+        Doklad_InternDoklad = 12
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -322,6 +324,14 @@ Public Class User
         oprStrediskoPripojene = VlastniStrediskoAPripojene
         oprMesicAktualni = VlastniStrediskoUzivatele
         oprMesicStrediskoPripojene = VlastniStrediskoUzivateleAPripojene
+        ''' <summary>Interni doklady (021): vse; doklady vlastnich partneru; strediska sezeni (s pripojenymi);
+        ''' strediska uzivatele (s pripojenymi).</summary>
+        Internal_All = Plny_pristup
+        Internal_All_PartneriMini = 49
+        Internal_My = 50
+        Internal_My_Partneri = 51
+        Internal_Owner_All = 52
+        Internal_Owner_My_Partneri = 53
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

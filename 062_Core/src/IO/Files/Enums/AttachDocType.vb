@@ -34,5 +34,7 @@ Public Enum AttachDocType
     Zapocet = 1
     Factoring = 1
     None = -1
+    ''' <summary>Prilohy interniho dokladu (seznam internich dokladu cte prilohy typu 8).</summary>
+    InterniDoklad = 8
 End Enum
 End Namespace

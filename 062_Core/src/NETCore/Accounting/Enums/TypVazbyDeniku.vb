@@ -4,9 +4,10 @@ Namespace NETCore.Accounting.Enums
 ''' </summary>
 Public Enum TypVazbyDeniku
     FinancniCeny = 0
-    ''' <summary>Zapocet (DOKLADY.ID).</summary>
-    Zapocty = 0
-    ''' <summary>Doklad (DOKLADY.ID).</summary>
-    Doklady = 0
+    ''' <summary>Doklad (DOKLADY.ID): zapocet, factoring, interni doklad.</summary>
+    Zapocty = FinancniCeny
+    Doklady = FinancniCeny
+    Doklad = FinancniCeny
+    InterniDoklad = FinancniCeny
 End Enum
 End Namespace

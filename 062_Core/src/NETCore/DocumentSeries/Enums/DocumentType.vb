@@ -8,5 +8,9 @@ Public Enum DocumentType
     Synaptic_Prevod = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Prevod
     Zapocet = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_Zapocet
     Factoring = Core.[Shared].DocumentSeries.Enums.DocumentType.Factoring
+    ''' <summary>Zasilka dodavateli (002): rada reklamaci dodavatelum.</summary>
+    Complaint_Supplier = Core.[Shared].DocumentSeries.Enums.DocumentType.Reklamace_Dodavatel
+    ''' <summary>Interni doklad (InterniDoklad.Create).</summary>
+    InterniDoklad = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_interni
 End Enum
 End Namespace

@@ -11,5 +11,12 @@ Public Enum StavyZpracovani
     Uhrada = 5
     Zauctovani_Dokladu = 6
     Schvaleni_Uhrady = 7
+    Podpis_Level1 = 1
+    Podpis_Level2 = 2
+    Podpis_Level3 = 3
+    Uz1_Formalni_Spravnost = 4
+    Uz2_Likvidace = 5
+    Uz3_Zauctovani = 6
+    Uz4_Schvaleni_Uhrady = 7
 End Enum
 End Namespace
