@@ -19,7 +19,7 @@ Partial Class Doklad_Storno
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents UltraLabel7 As Ixleza.Controls.ILabel
     Friend WithEvents UltraLabel1 As Ixleza.Controls.ILabel
-    Friend WithEvents InfoLabel1 As Ixleza.Core.InfoLabel
+    Friend WithEvents InfoLabel1 As Core.InfoLabel
     Friend WithEvents OptOdpojitVydejky As Ixleza.Controls.IStandardOption
     Friend WithEvents OptStornovatVydejky As Ixleza.Controls.IStandardOption
     Friend WithEvents BtnOK As Ixleza.Controls.IStandardButton
@@ -72,7 +72,7 @@ Partial Class Doklad_Storno
         Me.btnFiskalNahled = New Ixleza.Controls.IStandardButton
         Me.Panel6 = New System.Windows.Forms.Panel
         Me.UltraLabel7 = New Ixleza.Controls.ILabel
-        Me.InfoLabel1 = New Ixleza.Core.InfoLabel
+        Me.InfoLabel1 = New Core.InfoLabel
         CType(Me.cb_duvodstorna, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Doklad_Storno_Fill_Panel.SuspendLayout()
         Me.Panel6.SuspendLayout()
@@ -361,7 +361,7 @@ Partial Class Doklad_Storno
         Me.InfoLabel1.AccessibleRole = System.Windows.Forms.AccessibleRole.ToolBar
         Me.InfoLabel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.InfoLabel1.InfoKey = ""
-        Me.InfoLabel1.InfoType = Ixleza.Core.InfoLabel.InfoLabelType.Warning
+        Me.InfoLabel1.InfoType = Core.InfoLabel.InfoLabelType.Warning
         Me.InfoLabel1.Location = New System.Drawing.Point(0, 0)
         Me.InfoLabel1.Name = "InfoLabel1"
         Me.InfoLabel1.Size = New System.Drawing.Size(539, 22)

@@ -1,15 +1,15 @@
-Imports IxleZa.Core
-Imports IxleZa.Core.Common
-Imports IxleZa.Core.Grids
-Imports IxleZa.Core.Settings
-Imports IxleZa.Core.XML
+Imports Core
+Imports Core.Common
+Imports Core.Grids
+Imports Core.Settings
+Imports Core.XML
 Imports Ixleza.Controls
-Imports IxleZa.Core.Reports
-Imports IxleZa.Core.ReportForms
+Imports Core.Reports
+Imports Core.ReportForms
 Imports IxleZa.Ciselniky.Controls
 Imports Ixleza.Printing.dataset
-Imports IxleZa.Core.Printing
-Imports IxleZa.Core.Printing.dataset
+Imports Core.Printing
+Imports Core.Printing.dataset
 
 Public Class Doklad_Storno
 

@@ -22,13 +22,13 @@ Public Class PCLDoklady
         End Get
     End Property
 
-    Public Function Add() As Integer
+    Public Overrides Function Add() As Integer
         ' -1 is only the preselected partner. The document's partner comes from the dialog.
         Return GetNew.Add(-1)
     End Function
 
 
-    Public Function Add(ByVal IDPartner As Integer) As Integer
+    Public Overrides Function Add(ByVal IDPartner As Integer) As Integer
         Dim frm As frmAddDoklad
         Dim DruhDokladu As Enums.Druhy
         Dim IDPricemce As Integer
@@ -152,7 +152,7 @@ Public Class PCLDoklady
         End Try
     End Sub
 
-    Public Function Open(ByVal ID As Integer) As Boolean
+    Public Overrides Function Open(ByVal ID As Integer) As Boolean
         Dim IdentifikacePokladny As Boolean
         Dim NewDoklad As IForm = Nothing
         Try
@@ -209,7 +209,7 @@ Public Class PCLDoklady
 
     End Function
 
-    Public Function Storno(ByVal ID As Integer) As Boolean
+    Public Overrides Function Storno(ByVal ID As Integer) As Boolean
         ' The checks run in this order, and each one stops with its own message and returns
         ' False. True is returned only when the storno dialog ends with OK.
         If Doklad.StornoDocumentSimple(ID) Then
@@ -236,18 +236,18 @@ Public Class PCLDoklady
         End If
     End Function
 
-    Public Sub ShowUISellItems(ByVal IDPartner As Integer)
+    Public Overrides Sub ShowUISellItems(ByVal IDPartner As Integer)
         Dim frm As New frmPrehledProdeje(IDPartner, False)
         frm.ChildManager.ShowFormInMDI(frm)
     End Sub
 
-    Public Sub ShowUIMakeInvoices(ByVal IDPartner As Integer)
+    Public Overrides Sub ShowUIMakeInvoices(ByVal IDPartner As Integer)
         Dim frm As FrmFakturace
         frm = New FrmFakturace(IDPartner)
         FormManager.Show(frm, Me)
     End Sub
 
-    Public Sub ShowUIMakeCreditNotes(ByVal IDPartner As Integer)
+    Public Overrides Sub ShowUIMakeCreditNotes(ByVal IDPartner As Integer)
         Dim frm As frmFakturace_Dobropisy
         frm = New frmFakturace_Dobropisy(IDPartner)
         FormManager.Show(frm, Me)
@@ -257,7 +257,7 @@ Public Class PCLDoklady
     ''' Returns -1 when the overview is closed without OK. The three overloads differ only in
     ''' the arguments passed to frmPrehledProdeje.
     ''' </summary>
-    Public Function ShowUIGetSelltem(ByVal IDPartner As Integer) As Integer
+    Public Overrides Function ShowUIGetSelltem(ByVal IDPartner As Integer) As Integer
         Dim frm As New frmPrehledProdeje(IDPartner, True)
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             Return CType(frm, frmPrehledProdeje).IDSelectedItem
@@ -266,7 +266,7 @@ Public Class PCLDoklady
         End If
     End Function
 
-    Public Function ShowUIGetSelltem(ByVal IDPartner As Integer, ByVal IDSkupina As Integer) As Integer
+    Public Overrides Function ShowUIGetSelltem(ByVal IDPartner As Integer, ByVal IDSkupina As Integer) As Integer
         Dim frm As New frmPrehledProdeje(IDPartner, IDSkupina, True)
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             Return CType(frm, frmPrehledProdeje).IDSelectedItem
@@ -275,7 +275,7 @@ Public Class PCLDoklady
         End If
     End Function
 
-    Public Function ShowUIGetSelltem(ByVal IDPartner As Integer, ByVal IDSkupina As Integer, ByVal JenNevracene As Boolean) As Integer
+    Public Overrides Function ShowUIGetSelltem(ByVal IDPartner As Integer, ByVal IDSkupina As Integer, ByVal JenNevracene As Boolean) As Integer
         Dim frm As New frmPrehledProdeje(IDPartner, IDSkupina, True, JenNevracene)
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             Return CType(frm, frmPrehledProdeje).IDSelectedItem
@@ -335,7 +335,7 @@ Public Class PCLVydejky
         End Try
     End Function
 
-    Public Sub Open(ByVal ID As Integer)
+    Public Overrides Sub Open(ByVal ID As Integer)
         Try
             Dim frm As Vydejka
             frm = New Vydejka(ID, False)

@@ -1,5 +1,5 @@
 Imports Ixleza.Controls
-Imports IxleZa.Core.Komponenty.Ciselniky
+Imports Core.Komponenty.Ciselniky
 Imports IxleZa.Vydej.dialogy
 Imports Infragistics.Win.UltraWinGrid
 

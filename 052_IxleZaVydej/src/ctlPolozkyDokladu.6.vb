@@ -1,4 +1,4 @@
-Imports IxleZa.Core.Clients.Partneri
+Imports Core.Clients.Partneri
 Imports Infragistics.Win.UltraWinEditors
 Imports Infragistics.Shared
 Imports Infragistics.Win.UltraWinDataSource
@@ -6,8 +6,8 @@ Imports Infragistics.Win.UltraWinSchedule
 Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win.UltraWinToolbars
 Imports Infragistics.Win.UltraWinTabControl
-Imports IxleZa.Core
-Imports IxleZa.Core.NETCore.UI
+Imports Core
+Imports Core.NETCore.UI
 Imports Ixleza.FiskalniModul
 
 Partial Public Class ctlPolozkyDokladu

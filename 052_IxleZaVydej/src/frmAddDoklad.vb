@@ -1,6 +1,6 @@
-Imports IxleZa.Core
-Imports IxleZa.Core.NETCore.Doklady.Vydane
-Imports IxleZa.Core.NETCore
+Imports Core
+Imports Core.NETCore.Doklady.Vydane
+Imports Core.NETCore
 Imports IxleZa.Partneri
 Imports Ixleza.Controls
 

@@ -7,7 +7,6 @@ Partial Public Class frmPrehledProdeje
 
     Dim iIDPartner As Integer = -1
     Dim iIDSkupina As Integer = -1
-    Public Property IDSelectedItem As Integer = -1
 
 
     Dim iJenNevracene As Boolean = False

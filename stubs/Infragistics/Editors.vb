@@ -586,6 +586,12 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Class UltraCheckEditor
         Inherits CheckBox
         Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>Raised after the check state has changed (after CheckedChanged).</summary>
+        Public Event AfterCheckStateChanged As EventHandler
+        Protected Overrides Sub OnCheckStateChanged(e As EventArgs)
+            MyBase.OnCheckStateChanged(e)
+            RaiseEvent AfterCheckStateChanged(Me, e)
+        End Sub
         ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub

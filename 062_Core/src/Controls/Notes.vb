@@ -7,6 +7,12 @@ Public Class Notes
 
     Public Event OnEdit()
     Public Event OnChange()
+    ''' <summary>Barva poznamkoveho bloku se zmenila (BackColor).</summary>
+    Public Event PadColorsChange(ByVal color As System.Drawing.Color)
+    Protected Overrides Sub OnBackColorChanged(e As EventArgs)
+        MyBase.OnBackColorChanged(e)
+        RaiseEvent PadColorsChange(BackColor)
+    End Sub
     Private iID As Integer = -1
     Private ReadOnly lstNotes As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .HeaderStyle = ColumnHeaderStyle.Nonclickable}
     Private ReadOnly pnNew As New Panel With {.Dock = DockStyle.Bottom, .Height = 60}

@@ -13,6 +13,11 @@ Public Class DataExporter
         CSV_delimiter_tab = 4
         CSV_delimiter_semicolon_with_header_rows = 5
         CSV_delimiter_semicolon_with_header_rows_withexternalnum = 6
+        ''' <summary>Dalsi formaty, jak je nabizi tisk dokladu (priloha e-mailu).</summary>
+        Xls = 1
+        Excel = 2
+        PDF = 7
+        PriceListXLS = 8
     End Enum
 
     ''' <summary>

@@ -30,5 +30,40 @@ Public Class AccessRightManager
         Return Povoleno
     End Function
 
+    ''' <summary>
+    ''' Prava ke zmenam cen prihlaseneho uzivatele, jak je cte editor cen polozek (ctlCeny).
+    ''' Supervisor smi vse; jinak rozhoduji prava UZIVATELE_Opravneni_Pristupy.
+    ''' </summary>
+    Public Class PriceChangeAcces
+        ''' <summary>Pravo ke zmenam cen (bez nej se marze neoveruji).</summary>
+        Public Property PriceAccessEnabled As Boolean
+        Public Property HasEditPrice As Boolean
+        Public Property HasEditPriceUnderMin As Boolean
+        Public Property HasEditPriceUnderRef As Boolean
+        Public Property HasEditPriceUnderSellPrice As Boolean
+    End Class
+
+    ''' <summary>Cisla prav pro zmeny cen (UZIVATELE_Opravneni_Pristupy.ID_Opravneni).</summary>
+    Public Enum PriceRights
+        PriceAccessEnabled = 4701
+        EditPrice = 4702
+        EditPriceUnderMin = 4703
+        EditPriceUnderRef = 4704
+        EditPriceUnderSellPrice = 4705
+    End Enum
+
+    ''' <summary>Prava ke zmenam cen prihlaseneho uzivatele, nactena pri kazdem cteni.</summary>
+    Public Shared ReadOnly Property PriceAccess As PriceChangeAcces
+        Get
+            Dim p As New PriceChangeAcces
+            p.PriceAccessEnabled = OveritOpravneni(PriceRights.PriceAccessEnabled, False)
+            p.HasEditPrice = OveritOpravneni(PriceRights.EditPrice, False)
+            p.HasEditPriceUnderMin = OveritOpravneni(PriceRights.EditPriceUnderMin, False)
+            p.HasEditPriceUnderRef = OveritOpravneni(PriceRights.EditPriceUnderRef, False)
+            p.HasEditPriceUnderSellPrice = OveritOpravneni(PriceRights.EditPriceUnderSellPrice, False)
+            Return p
+        End Get
+    End Property
+
 End Class
 End Namespace

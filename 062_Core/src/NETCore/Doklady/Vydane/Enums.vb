@@ -50,6 +50,13 @@ Namespace NETCore.Doklady.Vydane.Enums
     End Enum
 
     ''' <summary>Vychozi tiskopisy vydanych dokladu (NETCore.Documents.Settings.Printing.IDBaseReport).</summary>
+    ''' <summary>Typ ceny dokladu (DOKLADY.TypCeny): ceny s dani, bez dane, nebo zadane rucne.</summary>
+    Public Enum TypCeny
+        sDani = 0
+        bezDani = 1
+        Manual = 2
+    End Enum
+
     Public Enum VychoziTiskopisy
         AB_DodaciList = 1
     End Enum

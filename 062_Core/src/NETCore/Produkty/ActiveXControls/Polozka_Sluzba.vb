@@ -13,6 +13,8 @@ Public Class Polozka_Sluzba
     End Enum
 
     Public Event OnKartaChange(ByVal cSluzbaID As Integer)
+    ''' <summary>Cena vybrane sluzby se zmenila.</summary>
+    Public Event event_OnCenaChange(ByVal NovaCena As InterfaceDefinition.RALMETEC.CatalogItemPrice)
     Private ReadOnly cboSluzba As New ComboBox With {.Dock = DockStyle.Fill, .DropDownStyle = ComboBoxStyle.DropDownList, .DisplayMember = "Nazev", .ValueMember = "ID"}
     Private ReadOnly btnClear As New Button With {.Dock = DockStyle.Right, .Width = 24, .Text = "X"}
     Private iIDSluzba As Integer = -1

@@ -1,0 +1,19 @@
+Namespace NETCore.ChangeLog.Enums
+''' <summary>Druhy zaznamu v zaznamu zmen (jak je jmenuji vydane doklady a jejich polozky).</summary>
+Public Enum RecordTypes
+    NotSet = -1
+    Doklady = 1
+    DokladyVydane = 1
+    Doklady_Vydane = 1
+    Faktura = 1
+    Paragon = 1
+    StornoDokladyVydane = 2
+    Doklady_Polozky = 3
+    DokladPolozkaZbozi = 3
+    Polozky_Doklady_Vydane = 3
+    Sluzby = 3
+    Vydej = 4
+    Vydejka = 4
+    VydejkaPolozka = 5
+End Enum
+End Namespace

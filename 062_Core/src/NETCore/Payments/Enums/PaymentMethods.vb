@@ -1,0 +1,17 @@
+Namespace NETCore.Payments.Enums
+''' <summary>
+''' Forma uhrady dokladu (DOKLADY.ID_FormaUhrady), jak ji jmenuji vydane doklady; hotove a prevodem
+''' jako PaymentTypes.
+''' </summary>
+Public Enum PaymentMethods
+    NotDefined = -1
+    Cash = 1
+    Hotove = 1
+    Bank_transfer = 2
+    DobirkaPresPoistovnu = 3
+    Karta = 6
+    Kartou = 6
+    Geis = 7
+    Paypal = 8
+End Enum
+End Namespace
