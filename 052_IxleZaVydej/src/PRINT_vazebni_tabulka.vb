@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Imports Core.NETCore.Database
+Imports Core.NETCore
 ''' <summary>
 ''' Vazebni tabulka tisku (PRINT_vazebni_tabulka): pod jednim cislem tisku (ID_Tisk) drzi ID vybranych
 ''' dokladu, aby je sestava mohla vybrat; Uklid je po tisku smaze.

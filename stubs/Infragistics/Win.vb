@@ -708,6 +708,8 @@ Namespace Infragistics.Win
 
     Public Class ValueListItemsCollection
         Inherits KeyedItems(Of ValueListItem)
+        ''' <summary>The value list that owns these items (Nothing for an editor's own list).</summary>
+        Public Property ValueList As ValueList
         Public Event ItemsChanged As EventHandler
         Protected Overrides Function KeyOf(item As ValueListItem) As String
             Return If(item.DataValue Is Nothing, Nothing, item.DataValue.ToString)
@@ -736,9 +738,11 @@ Namespace Infragistics.Win
     ''' <summary>Pairs of stored value and shown text, used by grid columns and combo editors.</summary>
     Public Class ValueList
         Public Sub New()
+            ValueListItems.ValueList = Me
         End Sub
         Public Sub New(key As String)
             Me.Key = key
+            ValueListItems.ValueList = Me
         End Sub
         Public Property Key As String
         Public Property SortStyle As ValueListSortStyle

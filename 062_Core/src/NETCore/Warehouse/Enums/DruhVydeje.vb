@@ -10,6 +10,7 @@ Public Enum DruhVydeje
     Dobropis = 101
     Reklamace = 102
     InventureniZapis = 201
+    kDruhInventarni = 201
     Rezie = 202
     InterniPrevod = 203
     Rezervace = 204
