@@ -190,7 +190,7 @@ Partial Public Class AddSmlouvaPolozka
         If AddNewMode = False Then
             ' When no dialog is asked for, the re-post runs without asking. Otherwise it runs only
             ' on Yes.
-            If Not ShowDialog OrElse UI.MsgboxTranslated(Translator.LocalizedString(186), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
+            If Not ShowDialog OrElse Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(186), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                 ' Accounting, the VAT breakdown and the VAT accounting are all rebuilt for the
                 ' same document id.
                 Uctovani.PreuctovatDoklad(_documentId)

@@ -79,7 +79,7 @@ Partial Class FrmSmlouva
         Dim appearance97 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim appearance166 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Me.UltraTabPageControl5 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-        Me.Synaptic_Smlouvy_Polozky1 = New Synaptic_Smlouvy_Polozky
+        Me.Synaptic_Smlouvy_Polozky1 = New Ralrolix_Smlouvy_Polozky
         Me.UltraTabPageControl8 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl
         Me.Synaptic_Smlouvy_Prilohy1 = New Synaptic_Smlouvy_Prilohy
         Me.UltraTabPageControl24 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl
@@ -1136,7 +1136,7 @@ Partial Class FrmSmlouva
     Friend WithEvents TxtPodepsal_1 As Infragistics.Win.UltraWinEditors.UltraComboEditor
     Friend WithEvents AX_Sidlo1 As Core.AX_Sidlo
     Friend WithEvents ChkNeurcito As Ixleza.Controls.IStandardCheckBox
-    Friend WithEvents Synaptic_Smlouvy_Polozky1 As Synaptic_Smlouvy_Polozky
+    Friend WithEvents Synaptic_Smlouvy_Polozky1 As Ralrolix_Smlouvy_Polozky
     Friend WithEvents Synaptic_Smlouvy_Prilohy1 As Synaptic_Smlouvy_Prilohy
     Friend WithEvents ChkAutoPlatba As Ixleza.Controls.IStandardCheckBox
     Friend WithEvents TxtPredmet As Ixleza.Controls.ITextEditor

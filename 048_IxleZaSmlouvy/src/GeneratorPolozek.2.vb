@@ -34,7 +34,7 @@ Partial Public Class GeneratorPolozek
         ' Every due date is built from the picked date's year, month and day, which drops any time
         ' part. Each step counts from this base, not from the previous item, so carried days never
         ' add up: from 31 Jan, two months gives 31 Mar.
-        SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value), Day(DT_Splatnost.Value))
+        SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value), DateAndTime.Day(DT_Splatnost.Value))
         ' The base-date item always gets the plain reference, with no running number.
         Call AddPolozka(SplatnostNext, iVS)
 
@@ -44,7 +44,7 @@ Partial Public Class GeneratorPolozek
             For iCnt = 1 To CInt(nmDen.Value)
                 ' The day may pass the month end and rolls over. For example, day 30 plus 5 lands
                 ' on day 4 or 5 of the next month.
-                SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value), Day(DT_Splatnost.Value) + iCnt)
+                SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value), DateAndTime.Day(DT_Splatnost.Value) + iCnt)
                 If ChkVs.Checked Then
                     ' The step index is the running number appended to the typed reference.
                     Call AddPolozka(SplatnostNext, iVS & Core.Utils.UtilsNumeric.FormatLong(iCnt, CInt(nmVSNext.Value)))
@@ -55,7 +55,7 @@ Partial Public Class GeneratorPolozek
             Next
         ElseIf OptTyden.Checked Then
             For iCnt = 1 To CInt(nmTyden.Value)
-                SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value), Day(DT_Splatnost.Value) + (iCnt * 7))
+                SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value), DateAndTime.Day(DT_Splatnost.Value) + (iCnt * 7))
                 If ChkVs.Checked Then
                     Call AddPolozka(SplatnostNext, iVS & Core.Utils.UtilsNumeric.FormatLong(iCnt, CInt(nmVSNext.Value)))
                 Else
@@ -67,7 +67,7 @@ Partial Public Class GeneratorPolozek
             For iCnt = 0 To CInt(nmMesic.Value)
                 ' DateSerial carries an out-of-range day into the next month. For example, 31 Jan
                 ' 2023 plus one month gives 31 Feb, which becomes 3 Mar 2023.
-                SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value) + iCnt, Day(DT_Splatnost.Value))
+                SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value) + iCnt, DateAndTime.Day(DT_Splatnost.Value))
                 If ChkVs.Checked Then
                     Call AddPolozka(SplatnostNext, iVS & Core.Utils.UtilsNumeric.FormatLong(iCnt, CInt(nmVSNext.Value)))
                 Else
@@ -77,7 +77,7 @@ Partial Public Class GeneratorPolozek
             Next
         ElseIf OptKvartal.Checked Then
             For iCnt = 0 To CInt(nmKvartal.Value)
-                SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value) + (iCnt * 3), Day(DT_Splatnost.Value))
+                SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value) + (iCnt * 3), DateAndTime.Day(DT_Splatnost.Value))
                 If ChkVs.Checked Then
                     Call AddPolozka(SplatnostNext, iVS & Core.Utils.UtilsNumeric.FormatLong(iCnt, CInt(nmVSNext.Value)))
                 Else
@@ -87,7 +87,7 @@ Partial Public Class GeneratorPolozek
             Next
         ElseIf OptRok.Checked Then
             For iCnt = 0 To CInt(nmRok.Value)
-                SplatnostNext = DateSerial(Year(DT_Splatnost.Value) + iCnt, Month(DT_Splatnost.Value), Day(DT_Splatnost.Value))
+                SplatnostNext = DateSerial(Year(DT_Splatnost.Value) + iCnt, Month(DT_Splatnost.Value), DateAndTime.Day(DT_Splatnost.Value))
                 If ChkVs.Checked Then
                     Call AddPolozka(SplatnostNext, iVS & Core.Utils.UtilsNumeric.FormatLong(iCnt, CInt(nmVSNext.Value)))
                 Else

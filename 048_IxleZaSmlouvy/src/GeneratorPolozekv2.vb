@@ -1,5 +1,5 @@
 Partial Public Class GeneratorPolozek
-    Implements Ixleza.Controls.IForm
+    Inherits Ixleza.Controls.IForm
 
 
     Public Sub AddPolozka(ByVal Datum As Date, ByVal Vs As String)
@@ -20,7 +20,7 @@ Partial Public Class GeneratorPolozek
                                         "Zaokrouhleni_Styl=" & Core.Config.[Global].Documents.Output.O.RoundStyle(CboMenaCizi.SelectedItem.DataValue) & ", " & _
                                         "Zaokrouhleni_Typ=" & Core.Config.[Global].Documents.Output.O.RoundType(CboMenaCizi.SelectedItem.DataValue) & ", " & _
                                         "ID_Smlouva=" & iIDSmlouva & ", " & _
-                                        "Datum=" & Core.NETCore.Database.cSQLdat(DateSerial(Year(Datum), Month(Datum), CInt(Day(Datum) - nmDnyPred.Value))) & ", " & _
+                                        "Datum=" & Core.NETCore.Database.cSQLdat(DateSerial(Year(Datum), Month(Datum), CInt(DateAndTime.Day(Datum) - nmDnyPred.Value))) & ", " & _
                                         "Datum_Splatnost=" & Core.NETCore.Database.cSQLdat(Datum) & ", " & _
                                         "Datum_ZdanPlneni=" & Core.NETCore.Database.cSQLdat(Datum) & ", " & _
                                         "UCT_Mesic=" & Month(Datum) & ", " & _

@@ -132,6 +132,8 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Property Control As Control
         Public Property ControlName As String
         Public Property DropDownArrowStyle As DropDownArrowStyle
+        ''' <summary>Whether the popup may be torn off into a floating window; kept only.</summary>
+        Public Property AllowTearaway As Boolean
         Friend Overrides Function MakeItem(inMenu As Boolean) As ToolStripItem
             If Control Is Nothing AndAlso Not String.IsNullOrEmpty(ControlName) AndAlso Manager IsNot Nothing AndAlso Manager.DockWithinContainer IsNot Nothing Then
                 Control = Manager.DockWithinContainer.Controls.Find(ControlName, True).FirstOrDefault

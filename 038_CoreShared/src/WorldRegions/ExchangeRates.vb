@@ -41,6 +41,9 @@ Public Class ExchangeRates
         GetPurchasePrice = BuyPriceCalculation
         ProductPrice = SellPriceCalculation
         Concurence_fromCurrency_ToForMat = ConcurencyPriceCalculation
+        ' The contracts' items (048): a contract's document and its foreign-currency payments.
+        UkoncenyDoklad = Agreement
+        Zahraniční_platby = Payment
     End Enum
 
     ''' <summary>

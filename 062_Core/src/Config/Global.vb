@@ -49,6 +49,23 @@ Public Class [Global]
                 End Try
             End Get
         End Property
+
+        ''' <summary>
+        ''' Rad zaokrouhleni castek dokladu (DOKLADY.Zaokrouhleni_Styl) v kazde mene: na tolik
+        ''' desetinnych mist, kolik jich ma nastaveni meny (SettingForMenaKurz.CurrencyDigits).
+        ''' </summary>
+        Public ReadOnly Property RoundStyle(Optional ByVal IDMena As Integer = -1) As Utils.Enums.RoundStyle
+            Get
+                Return CType(100 + Setting.SettingForMenaKurz.CurrencyDigits, Utils.Enums.RoundStyle)
+            End Get
+        End Property
+
+        ''' <summary>Zpusob zaokrouhleni castek dokladu (DOKLADY.Zaokrouhleni_Typ): matematicky v kazde mene.</summary>
+        Public ReadOnly Property RoundType(Optional ByVal IDMena As Integer = -1) As Utils.Enums.RoundType
+            Get
+                Return Utils.Enums.RoundType.Matematicky
+            End Get
+        End Property
     End Class
 End Class
 End Namespace

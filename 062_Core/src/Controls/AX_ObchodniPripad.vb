@@ -8,6 +8,7 @@ Public Class AX_ObchodniPripad
 
     Public Enum AXFormat
         Classic = 0
+        Souvislý = 1
     End Enum
 
     Friend WithEvents LblPripad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

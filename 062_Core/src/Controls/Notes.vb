@@ -7,6 +7,8 @@ Public Class Notes
 
     Public Event OnEdit()
     Public Event OnChange()
+    ''' <summary>Barva bloku poznamek se zmenila (048 FrmSmlouva ji obsluhuje).</summary>
+    Public Event PadColorsChange(ByVal color As Color)
     Private iID As Integer = -1
     Private ReadOnly lstNotes As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .HeaderStyle = ColumnHeaderStyle.Nonclickable}
     Private ReadOnly pnNew As New Panel With {.Dock = DockStyle.Bottom, .Height = 60}

@@ -62,6 +62,42 @@ Public Class UI
         End Using
     End Function
 
+    ''' <summary>Zapisy deniku dokladu ID (likvidace) v okne; s Modalni ceka na jeho zavreni.</summary>
+    Public Shared Sub ViewLikvidace(ByVal ID As Integer, ByVal Typ As Enums.TypVazbyDeniku, Optional ByVal Modalni As Boolean = False)
+        Dim f As Form = Okno("Likvidace dokladu", New GUI.Ucto_Denik_Likvidace, ID, Typ, False)
+        If Modalni Then
+            f.ShowDialog()
+            f.Dispose()
+        Else
+            f.Show()
+        End If
+    End Sub
+
+    ''' <summary>Predkontace dokladu ID: jeho zapisy deniku k potvrzeni; OK, kdyz je uzivatel potvrdil.</summary>
+    Public Shared Function EditPredkontace_Doklad(ByVal ID As Integer) As DialogResult
+        Using f As Form = Okno("Předkontace dokladu", New GUI.Ucto_Denik_Likvidace, ID, Enums.TypVazbyDeniku.Doklady, True)
+            Return f.ShowDialog()
+        End Using
+    End Function
+
+    ''' <summary>Okno se seznamem zapisu dokladu ID (Seznam), s tlacitky OK a Storno, je-li SPotvrzenim.</summary>
+    Friend Shared Function Okno(ByVal Titulek As String, ByVal Seznam As GUI.Ucto_Denik_Likvidace, ByVal ID As Integer, ByVal Typ As Enums.TypVazbyDeniku, ByVal SPotvrzenim As Boolean) As Form
+        Dim f As New Form With {.Text = Ixleza.Controls.TSaver.TranslateObject(Titulek), .Width = 640, .Height = 360, .StartPosition = FormStartPosition.CenterParent}
+        Seznam.Dock = DockStyle.Fill
+        f.Controls.Add(Seznam)
+        If SPotvrzenim Then
+            Dim Pruh As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 32, .FlowDirection = FlowDirection.RightToLeft}
+            Dim Storno As New Button With {.Text = "Storno", .DialogResult = DialogResult.Cancel}
+            Dim OK As New Button With {.Text = "OK", .DialogResult = DialogResult.OK}
+            Pruh.Controls.AddRange(New Control() {Storno, OK})
+            f.Controls.Add(Pruh)
+            f.AcceptButton = OK
+            f.CancelButton = Storno
+        End If
+        Seznam.Nacist(ID, Typ)
+        Return f
+    End Function
+
     Private Shared Function Tabulka(ByVal SQL As String, ParamArray Hodnoty As Object()) As DataTable
         Dim t As New DataTable
         Dim a As New SqlDataAdapter(SQL, Database.Connection)

@@ -8,6 +8,12 @@ Namespace NETCore.Doklady
 Public Class LevelLock
     Public Enum LevelLockLevels
         LedgerRelease = 6
+        Level1_Uctovnictvi = 1
+        Level2_FaKUv = 2
+        Level3_Provozovatel = 3
+        Level4_FormalniSpravnost = 4
+        Level6_Zauctovani = 6
+        Level7_SchvaleniUhrady = 7
     End Enum
 
     Public Shared Function LockState(ByVal IDDoklad As Integer, ByVal Level As LevelLockLevels) As Boolean

@@ -71,6 +71,14 @@ Public Class UI
         f.Show()
     End Sub
 
+    ''' <summary>
+    ''' Formy uhrady (DOKLADY_CIS_FormyUhrady), vybrana IDSelected. Formy nejsou rozliseny podle
+    ''' druhu platby, nabizeji se proto vsechny; s neprazdnym TextPrazdne je prvni polozka -1.
+    ''' </summary>
+    Public Shared Sub FillListOfPaymentOptions(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer, ByVal Druh As Payments.Enums.PaymentTypes, ByVal IDPartner As Integer, ByVal TextPrazdne As String)
+        Naplnit(Cbo, New SqlCommand("SELECT ID, FormaUhrady FROM DOKLADY_CIS_FormyUhrady ORDER BY ID", Database.Connection), IDSelected, TextPrazdne <> "", TextPrazdne)
+    End Sub
+
     ''' <summary>Zakladni typy kontaktu (polozky ciselniku 31, jako seznam typu kontaktu), vybrany IDSelected.</summary>
     Public Shared Sub FillListOfBaseContactTypes(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer)
         Ciselniky.Ciselnik.FillList(31, Cbo, 1, IDSelected)

@@ -235,6 +235,8 @@ Public Class User
         Licence = 9
         PrehledZavazky = 10
         PrehledPohledavky = 11
+        ''' <summary>Evidence smluv (048).</summary>
+        Smlouvy = 12
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -303,6 +305,14 @@ Public Class User
         OvlastniSpravceStredisek = 46
         PverenaProvozovna = 47
         PripojenaStrediska = 48
+        ''' <summary>Smlouvy (048): vsechny; smlouvy vlastnich partneru; smlouvy strediska relace,
+        ''' i s pripojenymi strediskami; totez pro stredisko z karty uzivatele.</summary>
+        VsechnyZaznamy = Plny_pristup
+        VlastniSamostatnePriliezitosti = 49
+        VlastniStrediskoPouzeZaznamyKtereVlastnim = 50
+        VlastniStrediskoObsah = 51
+        VlastniStrediskoPouzeZaznamyKtereVlastnim_CiselnikUzivatelu = 52
+        VlastniStrediskoObsah_CiselnikUzivatelu = 53
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

@@ -29,5 +29,8 @@ Public Enum AttachDocType
     Prijmovy_pokladní_dokald = 7
     PrijmovyDoklad = 7
     VydajovyPokladni_doklad = 7
+    ''' <summary>Prilohy a poznamky smlouvy (SMLOUVY); seznam smluv pocita prilohy tohoto druhu.</summary>
+    Smlouvy = 48
+    Smlouva = Smlouvy
 End Enum
 End Namespace

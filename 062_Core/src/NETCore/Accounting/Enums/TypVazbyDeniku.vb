@@ -4,5 +4,6 @@ Namespace NETCore.Accounting.Enums
 ''' </summary>
 Public Enum TypVazbyDeniku
     FinancniCeny = 0
+    Doklady = FinancniCeny
 End Enum
 End Namespace

@@ -70,6 +70,18 @@ Public Class UI
         Cbo.Value = ID
     End Sub
 
+    ''' <summary>Cleneni DPH dokladu ID: jeho zapisy deniku DPH k potvrzeni; OK, kdyz je uzivatel potvrdil.</summary>
+    Public Shared Function EditCleneniDPH_Doklad(ByVal ID As Integer) As DialogResult
+        Using f As Form = Accounting.UI.Okno("Členění DPH dokladu", New GUI.Ucto_Denik_DPH, ID, Enums.TypVazbyDeniku.Doklady, True)
+            Return f.ShowDialog()
+        End Using
+    End Function
+
+    ''' <summary>Znovu rozclene DPH dokladu ID: zapisy deniku DPH dostanou dan podle sve sazby.</summary>
+    Public Shared Sub CleneniDPH_Doklad(ByVal ID As Integer)
+        VATAccounting.PreuctovatDoklad(ID)
+    End Sub
+
     Private Shared Function Nacist(ByVal SQL As String) As DataTable
         Dim t As New DataTable
         Dim a As New SqlDataAdapter(SQL, Database.Connection)

@@ -6,5 +6,6 @@ Public Enum DocumentType
     NakladoveListDoprava = 800001
     Code_NakladovyListPokladnySkladovy = 800002
     Synaptic_Prevod = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Prevod
+    Smlouvy = Core.[Shared].DocumentSeries.Enums.DocumentType.Smlouva
 End Enum
 End Namespace

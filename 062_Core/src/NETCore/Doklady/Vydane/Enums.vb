@@ -59,4 +59,21 @@ Namespace NETCore.Doklady.Vydane.Enums
         Zbozi = 1
     End Enum
 
+    ''' <summary>Urovne zpracovani (podpisu) dokladu: DOKLADY.Podpis_LEVEL1 az Podpis_LEVEL7 (038 StavyZpracovani).</summary>
+    Public Enum StavyZpracovani
+        Level1_Uctovnictvi = 1
+        Level2_FaKUv = 2
+        Level3_Provozovatel = 3
+        Level4_FormalniSpravnost = 4
+        Level5_Likvidace = 5
+        Level6_Zauctovani = 6
+        Level7_SchvaleniUhrady = 7
+    End Enum
+
+    ''' <summary>Typ ceny dokladu (DOKLADY.ID_TypCeny), jak ho nabizi Doklady.UI.LoadList_TypCeny.</summary>
+    Public Enum TypCeny
+        S_DPH = 0
+        Bez_DPH = 1
+    End Enum
+
 End Namespace

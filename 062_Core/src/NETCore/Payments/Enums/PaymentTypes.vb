@@ -8,6 +8,7 @@ Public Enum PaymentTypes
     All = -1
     Hotove = 1
     BankTransfer = 2
+    Prevodem = BankTransfer
     DopravniSluzba = 3
 End Enum
 End Namespace

@@ -25,5 +25,7 @@ Public Enum UserTypes
     Personal = All
     ''' <summary>Zamestnanci, jako Employee.</summary>
     Zam = Employee
+    ''' <summary>Uzivatele programu (vsechny osoby), jako All.</summary>
+    InternalUser = All
 End Enum
 End Namespace

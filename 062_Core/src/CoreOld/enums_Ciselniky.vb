@@ -1,0 +1,19 @@
+Partial Public Class CoreOld
+    ''' <summary>Ciselniky (a_Ciselnik_Seznam_Ciselniku.ID), jak je casti predavaji Ciselnik.FillList a GetCiselnik.</summary>
+    Public Enum enums_Ciselniky
+        ''' <summary>Typy smluv (048, SMLOUVY.ID_Typ).</summary>
+        SmlouvyTypy = 48001
+        ''' <summary>Pozice stran smlouvy (048, SMLOUVY.ID_Pozice_1 a ID_Pozice_2).</summary>
+        SmlouvyPozice = 48002
+    End Enum
+
+    ''' <summary>Sloupce polozky ciselniku men (19): Val_2 kod meny.</summary>
+    Public Enum enums_ciselnikyMeny
+        enmKod = 2
+    End Enum
+
+    ''' <summary>Zpusob hledani, ktery casti predavaji GetCiselnik (na miste vybrane polozky 1).</summary>
+    Public Enum enumSearchParamType
+        searchType_Equals = 1
+    End Enum
+End Class
