@@ -52,9 +52,9 @@ Public Class Synaptic_Smlouvy_Prilohy
         ' Reordering the query changes which columns get hidden.
         Grd.DisplayLayout.Bands(0).Columns(0).Hidden = True
         Grd.DisplayLayout.Bands(0).Columns(1).Hidden = True
-        Grd.DisplayLayout.Bands(0).Columns("Datum").Header.Caption = LocalizedString("<LS:142#>")
-        Grd.DisplayLayout.Bands(0).Columns("Cislo").Header.Caption = LocalizedString("<LS:143#>")
-        Grd.DisplayLayout.Bands(0).Columns("Predmet").Header.Caption = LocalizedString("<LS:144#>")
+        Grd.DisplayLayout.Bands(0).Columns("Datum").Header.Caption = LocalizedStringByKey("<LS:142#>")
+        Grd.DisplayLayout.Bands(0).Columns("Cislo").Header.Caption = LocalizedStringByKey("<LS:143#>")
+        Grd.DisplayLayout.Bands(0).Columns("Predmet").Header.Caption = LocalizedStringByKey("<LS:144#>")
         Grd.DisplayLayout.Bands(0).Columns("Datum").CellAppearance.TextHAlign = Infragistics.Win.HAlign.Center
         Grd.DisplayLayout.Bands(0).Columns("Cislo").CellAppearance.TextHAlign = Infragistics.Win.HAlign.Left
         Grd.DisplayLayout.Bands(0).Columns("Predmet").CellAppearance.TextHAlign = Infragistics.Win.HAlign.Left
