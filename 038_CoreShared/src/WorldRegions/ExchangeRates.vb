@@ -44,6 +44,9 @@ Public Class ExchangeRates
         Default_AutoMLOKdePrvnimZnakuJeHlavniMena = _base
         ' The use that the internal documents (021) name for their rate.
         eu_Uzivatel = InternalDocument
+        ' The contracts' items (048): a contract's document and its foreign-currency payments.
+        UkoncenyDoklad = Agreement
+        Zahraniční_platby = Payment
     End Enum
 
     ''' <summary>

@@ -1,18 +1,19 @@
 Imports System.Data.SqlClient
 
-Namespace NETCore.Doklady
+Namespace NETCore.Doklady.UI
 ''' <summary>
 ''' Vyber dokladu (DOKLADY) do jinych dokladu: okno se seznamem dokladu podle partnera, typu,
-''' obdobi a stavu uhrady, ze ktereho uzivatel oznaci jeden nebo vice dokladu.
+''' obdobi a stavu uhrady, ze ktereho uzivatel oznaci jeden nebo vice dokladu. Modul ve jmennem
+''' prostoru UI, aby UI. z Ixleza.Controls v souborech s Imports Core.NETCore.Doklady zustalo jednoznacne.
 ''' </summary>
-Public Class UI
+Public Module DokladyUI
 
     ''' <summary>
     ''' Doklady partnera IDPartner (-1 vsech partneru), ktere uzivatel vybere: prijate, vydane,
     ''' zapocty, factoring a interni podle voleb, s datem od DatumOd do DatumDo (nezadane
     ''' neomezuje) a ve stavu uhrady StavUhrady. Po Storno je seznam prazdny.
     ''' </summary>
-    Public Shared Function ListGroup(ByVal IDPartner As Integer, Optional ByVal Filtr As Seznam_Doklady.FiltrKontaktu = Seznam_Doklady.FiltrKontaktu.PouzeTahleFirma,
+    Public Function ListGroup(ByVal IDPartner As Integer, Optional ByVal Filtr As Seznam_Doklady.FiltrKontaktu = Seznam_Doklady.FiltrKontaktu.PouzeTahleFirma,
                                      Optional ByVal Prijate As Boolean = True, Optional ByVal Vydane As Boolean = True, Optional ByVal Zapocty As Boolean = True,
                                      Optional ByVal Factoring As Boolean = True, Optional ByVal Interni As Boolean = True, Optional ByVal ZobrazitStavUhrady As Boolean = False,
                                      Optional ByVal DatumOd As Date = Nothing, Optional ByVal DatumDo As Date = Nothing,
@@ -29,11 +30,11 @@ Public Class UI
     End Function
 
     ''' <summary>Vydane (Vydane True) nebo prijate doklady vsech partneru, jako ListGroup.</summary>
-    Public Shared Function ListGroup(ByVal Vydane As Boolean, ByVal DatumOd As Date, ByVal DatumDo As Date, ByVal StavUhrady As Vydane.Enums.StavUhrady) As List(Of Integer)
+    Public Function ListGroup(ByVal Vydane As Boolean, ByVal DatumOd As Date, ByVal DatumDo As Date, ByVal StavUhrady As Vydane.Enums.StavUhrady) As List(Of Integer)
         Return Vybrat(-1, New List(Of Integer) From {If(Vydane, 2, 1)}, DatumOd, DatumDo, StavUhrady)
     End Function
 
-    Private Shared Function Vybrat(ByVal IDPartner As Integer, ByVal Typy As List(Of Integer), ByVal DatumOd As Date, ByVal DatumDo As Date, ByVal StavUhrady As Vydane.Enums.StavUhrady) As List(Of Integer)
+    Private Function Vybrat(ByVal IDPartner As Integer, ByVal Typy As List(Of Integer), ByVal DatumOd As Date, ByVal DatumDo As Date, ByVal StavUhrady As Vydane.Enums.StavUhrady) As List(Of Integer)
         Dim Vysledek As New List(Of Integer)
         If Typy.Count = 0 Then Return Vysledek
         Dim cm As New SqlCommand("SELECT D.ID, D.Cislo_Dokladu, D.Datum, K.NazevFirmy AS Partner, D.Castka, D.Castka_Cizi FROM DOKLADY D LEFT JOIN SYSTEM_Kontakty K ON K.ID=D.ID_Kontakt " &
@@ -75,5 +76,13 @@ Public Class UI
         End Using
         Return Vysledek
     End Function
-End Class
+
+    ''' <summary>Typy ceny (s DPH, bez DPH), vybrany Vybrany.</summary>
+    Public Sub LoadList_TypCeny(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Vybrany As Vydane.Enums.TypCeny)
+        Cbo.Items.Clear()
+        Cbo.Items.Add(CInt(Vydane.Enums.TypCeny.S_DPH), Ixleza.Controls.TSaver.TranslateObject("s DPH"))
+        Cbo.Items.Add(CInt(Vydane.Enums.TypCeny.Bez_DPH), Ixleza.Controls.TSaver.TranslateObject("bez DPH"))
+        Cbo.Value = CInt(Vybrany)
+    End Sub
+End Module
 End Namespace

@@ -240,6 +240,8 @@ Public Class User
         Factoring = 13
         ''' <summary>Interni doklady (021).</summary>
         Doklad_InternDoklad = 12
+        ''' <summary>Evidence smluv (048).</summary>
+        Smlouvy = 14
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -332,6 +334,14 @@ Public Class User
         Internal_My_Partneri = 51
         Internal_Owner_All = 52
         Internal_Owner_My_Partneri = 53
+        ''' <summary>Smlouvy (048): vsechny; smlouvy vlastnich partneru; smlouvy strediska relace,
+        ''' i s pripojenymi strediskami; totez pro stredisko z karty uzivatele.</summary>
+        VsechnyZaznamy = Plny_pristup
+        VlastniSamostatnePriliezitosti = 49
+        VlastniStrediskoPouzeZaznamyKtereVlastnim = 50
+        VlastniStrediskoObsah = 51
+        VlastniStrediskoPouzeZaznamyKtereVlastnim_CiselnikUzivatelu = 52
+        VlastniStrediskoObsah_CiselnikUzivatelu = 53
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

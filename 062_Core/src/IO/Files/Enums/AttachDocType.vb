@@ -36,5 +36,8 @@ Public Enum AttachDocType
     None = -1
     ''' <summary>Prilohy interniho dokladu (seznam internich dokladu cte prilohy typu 8).</summary>
     InterniDoklad = 8
+    ''' <summary>Prilohy a poznamky smlouvy (SMLOUVY); seznam smluv pocita prilohy tohoto druhu.</summary>
+    Smlouvy = 48
+    Smlouva = Smlouvy
 End Enum
 End Namespace

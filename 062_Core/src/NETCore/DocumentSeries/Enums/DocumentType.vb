@@ -12,5 +12,6 @@ Public Enum DocumentType
     Complaint_Supplier = Core.[Shared].DocumentSeries.Enums.DocumentType.Reklamace_Dodavatel
     ''' <summary>Interni doklad (InterniDoklad.Create).</summary>
     InterniDoklad = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_interni
+    Smlouvy = Core.[Shared].DocumentSeries.Enums.DocumentType.Smlouva
 End Enum
 End Namespace

@@ -50,11 +50,13 @@ Namespace NETCore.Doklady.Vydane.Enums
     End Enum
 
     ''' <summary>Vychozi tiskopisy vydanych dokladu (NETCore.Documents.Settings.Printing.IDBaseReport).</summary>
-    ''' <summary>Typ ceny dokladu (DOKLADY.TypCeny): ceny s dani, bez dane, nebo zadane rucne.</summary>
+    ''' <summary>Typ ceny dokladu (DOKLADY.TypCeny, DOKLADY.ID_TypCeny): ceny s dani, bez dane, nebo zadane rucne.</summary>
     Public Enum TypCeny
         sDani = 0
         bezDani = 1
         Manual = 2
+        S_DPH = sDani
+        Bez_DPH = bezDani
     End Enum
 
     Public Enum VychoziTiskopisy

@@ -8,8 +8,8 @@ Public Enum PaymentTypes
     All = -1
     Hotove = 1
     BankTransfer = 2
-    DopravniSluzba = 3
     Prevodem = BankTransfer
+    DopravniSluzba = 3
     ''' <summary>Factoringova smlouva.</summary>
     FactoringContract = 5
     Zapocet = 4

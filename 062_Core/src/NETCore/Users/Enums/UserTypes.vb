@@ -27,5 +27,7 @@ Public Enum UserTypes
     Zam = Employee
     ''' <summary>Osoby, jako All.</summary>
     Osoba = All
+    ''' <summary>Uzivatele programu (vsechny osoby), jako All.</summary>
+    InternalUser = All
 End Enum
 End Namespace

@@ -18,5 +18,12 @@ Public Enum StavyZpracovani
     Uz2_Likvidace = 5
     Uz3_Zauctovani = 6
     Uz4_Schvaleni_Uhrady = 7
+    Level1_Uctovnictvi = 1
+    Level2_FaKUv = 2
+    Level3_Provozovatel = 3
+    Level4_FormalniSpravnost = 4
+    Level5_Likvidace = 5
+    Level6_Zauctovani = 6
+    Level7_SchvaleniUhrady = 7
 End Enum
 End Namespace
