@@ -417,4 +417,9 @@ Public Class IForm
         IDsString.Clear()
     End Sub
 
+    ''' <summary>Text prelozeny do aktivniho jazyka (TSaver.TranslateObject).</summary>
+    Protected Shared Function TRL(ByVal Text As String) As String
+        Return TSaver.TranslateObject(Text)
+    End Function
+
 End Class

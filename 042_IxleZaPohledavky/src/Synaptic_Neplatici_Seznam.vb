@@ -246,7 +246,7 @@ Public Class Synaptic_Neplatici_Seznam
 
         Catch
             ' Any failure stops the remaining layout steps, and only the message is shown.
-            UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
     Private Sub Grd_InitializeRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) Handles Grd.InitializeRow
@@ -357,7 +357,7 @@ Public Class Synaptic_Neplatici_Seznam
                     ' Cells("ID") throws, and the catch below reports it.
                     BalikPohledavek.GetInterface.Open(Grd.Selected.Rows(0).Cells("ID").Value)
                 Case "Delete"
-                    If UI.MsgboxTranslated(Translator.LocalizedString(239), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
+                    If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(239), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                         ' The list is reloaded only when the delete reports success.
                         If BalikPohledavek.Delete(Grd.Selected.Rows(0).Cells("ID").Value()) Then Nacist()
                     End If
@@ -371,7 +371,7 @@ Public Class Synaptic_Neplatici_Seznam
                     FormManager.Show(Frm, Me)
             End Select
         Catch
-            UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
 

@@ -45,7 +45,7 @@ Public Class Synaptic_Pohledavky_Dohody_Seznam
     Me.Grd.DisplayLayout.Bands(0).Override.RowAppearance.BorderColor = Color.WhiteSmoke
 
     ' The key "Nazev" must match the column name returned by the query.
-    Me.Grd.DisplayLayout.Bands(0).Columns("Nazev").Header.Caption = Core.NETCore.Translator.LocalizedString(144)
+    Me.Grd.DisplayLayout.Bands(0).Columns("Nazev").Header.Caption = Translator.LocalizedString(144)
   End Sub
 
   Private Sub Grd_InitializeRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) Handles Grd.InitializeRow

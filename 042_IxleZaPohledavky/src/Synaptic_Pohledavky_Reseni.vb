@@ -142,7 +142,7 @@ Public Class Synaptic_Pohledavky_Reseni
             e.Layout.Bands(0).ColHeadersVisible = True
             '###################################################################################################
         Catch
-            Call UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Call Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
 
@@ -235,7 +235,7 @@ Public Class Synaptic_Pohledavky_Reseni
 
     Public Sub Add()
         Try
-            If iLocked Then UI.MsgboxTranslated("Uzamčeno pro úpravy.", MsgBoxStyle.Information, Nothing, "") : Exit Sub
+            If iLocked Then Ixleza.Controls.UI.MsgboxTranslated("Uzamčeno pro úpravy.", MsgBoxStyle.Information, Nothing, "") : Exit Sub
             ' A new ID is requested before the dialog opens; the third argument is True here and
             ' False in Edit.
             Dim F As New AddReseni(Core.NETCore.Database.NewID("DOKLADY_Pohledavky_Reseni"), iIDPohledavka, True, False)
@@ -253,7 +253,7 @@ Public Class Synaptic_Pohledavky_Reseni
 
     Public Sub Edit()
         Try
-            If iLocked Then UI.MsgboxTranslated("Uzamčeno pro úpravy.", MsgBoxStyle.Information, Nothing, "") : Exit Sub
+            If iLocked Then Ixleza.Controls.UI.MsgboxTranslated("Uzamčeno pro úpravy.", MsgBoxStyle.Information, Nothing, "") : Exit Sub
             ' Only the first selected row is opened. With no selection, Rows(0) throws and the
             ' empty Catch ends the call with no message.
             Dim F As New AddReseni(CInt(Grd.Selected.Rows(0).Cells("ID").Value), iIDPohledavka, False, False)
@@ -269,8 +269,8 @@ Public Class Synaptic_Pohledavky_Reseni
     Public Sub Delete()
         ' Delete has no Try of its own, so errors reach the ToolClick handler instead of being
         ' swallowed.
-        If iLocked Then UI.MsgboxTranslated("Uzamčeno pro úpravy.", MsgBoxStyle.Information, Nothing, "") : Exit Sub
-        If UI.MsgboxTranslated("Opravdu odstranit vybrané řešení balíku pohledávek?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
+        If iLocked Then Ixleza.Controls.UI.MsgboxTranslated("Uzamčeno pro úpravy.", MsgBoxStyle.Information, Nothing, "") : Exit Sub
+        If Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit vybrané řešení balíku pohledávek?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
         ' Each selected row is deleted by its ID with a separate command. If one delete throws,
         ' the steps after the loop, UpdateState and the reload, are skipped.
         For i As Integer = 0 To Grd.Selected.Rows.Count - 1

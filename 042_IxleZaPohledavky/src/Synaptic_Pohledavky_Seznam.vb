@@ -420,7 +420,7 @@ Public Class Synaptic_Pohledavky_Seznam
 
                 Case "Export"
                     ' Exits without exporting when the access check returns False.
-                    If NETCore.Users.AccessRightManager.OveritOpravneni(194) = False Then Exit Sub
+                    If Core.NETCore.Users.AccessRightManager.OveritOpravneni(194) = False Then Exit Sub
                     Exporting.DataExporter.ExportGrid(Grd)
 
                 Case "Gen"

@@ -361,8 +361,8 @@ Public Class Synaptic_Pohledavky_ZavazkyBaliku
                 ' Only the date parts are compared, so any time of day is ignored. A null
                 ' Datum_Splatnost fails the conversion and lands in the Catch below as "Nelze
                 ' určit".
-                Dim DLastPerDay As Date = DateSerial(Year(Now), Month(Now), Day(Now))
-                Dim DLastPerDay2 As Date = DateSerial(Year(e.Row.Cells("Datum_Splatnost").Value), Month(e.Row.Cells("Datum_Splatnost").Value), Day(e.Row.Cells("Datum_Splatnost").Value))
+                Dim DLastPerDay As Date = DateSerial(Year(Now), Month(Now), DateAndTime.Day(Now))
+                Dim DLastPerDay2 As Date = DateSerial(Year(e.Row.Cells("Datum_Splatnost").Value), Month(e.Row.Cells("Datum_Splatnost").Value), DateAndTime.Day(e.Row.Cells("Datum_Splatnost").Value))
 
                 If DLastPerDay2 = DLastPerDay Then e.Row.Cells("Stav_Splatnost").Value = "Splatné dnes" : e.Row.Cells("Stav_Splatnost").Appearance.ForeColor = Drawing.Color.SteelBlue Else If DLastPerDay2 > DLastPerDay Then e.Row.Cells("Stav_Splatnost").Value = "Před splatností" : e.Row.Cells("Stav_Splatnost").Appearance.ForeColor = Drawing.Color.Green Else If DLastPerDay2 < DLastPerDay Then e.Row.Cells("Stav_Splatnost").Value = "Po splatnosti" : e.Row.Cells("Stav_Splatnost").Appearance.ForeColor = Drawing.Color.Crimson
 
@@ -473,7 +473,7 @@ Public Class Synaptic_Pohledavky_ZavazkyBaliku
         Select Case e.Tool.Key
             Case "Edit" : Open()
             ' Opens the partner card for the first selected row's ID_Kontakt.
-            Case "OpenAK" : If Grd.Selected.Rows.Count > 0 Then Partneri.Partner.GetNew.Open(CInt(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & ""))
+            Case "OpenAK" : If Grd.Selected.Rows.Count > 0 Then NETCore.Partneri.Partner.GetNew.Open(CInt(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & ""))
             Case "Export"
                 ' Returns without exporting when the access check fails.
                 If Users.AccessRightManager.OveritOpravneni(192) = False Then Exit Sub

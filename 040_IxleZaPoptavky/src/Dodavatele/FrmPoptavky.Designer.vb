@@ -16,7 +16,7 @@ Partial Class FrmPoptavky
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents UltraGroupBox5 As Ixleza.Controls.IGroupBox
     Friend WithEvents AxCaption1 As Core.AXCaption
-    Friend WithEvents Poptavky1 As IxleZa.Poptavky.Poptavky
+    Friend WithEvents Poptavky1 As IxleZa.Poptavky.Dodavatele.Poptavky
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
@@ -24,7 +24,7 @@ Partial Class FrmPoptavky
     Private Sub InitializeComponent()
         Dim Appearance17 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance18 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
-        Me.Poptavky1 = New IxleZa.Poptavky.Poptavky
+        Me.Poptavky1 = New IxleZa.Poptavky.Dodavatele.Poptavky
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.UltraGroupBox5 = New Ixleza.Controls.IGroupBox
         Me.AxCaption1 = New Core.AXCaption
@@ -38,7 +38,7 @@ Partial Class FrmPoptavky
         Me.Poptavky1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Poptavky1.Location = New System.Drawing.Point(3, 3)
         Me.Poptavky1.Name = "Poptavky1"
-        Me.Poptavky1.p_DoubleClickAction = IxleZa.Poptavky.Poptavky.AX_DoubleClickAction.OdDblClickDoubleClick
+        Me.Poptavky1.p_DoubleClickAction = IxleZa.Poptavky.Dodavatele.Poptavky.AX_DoubleClickAction.OdDblClickDoubleClick
         Me.Poptavky1.Size = New System.Drawing.Size(788, 446)
         Me.Poptavky1.TabIndex = 0
         '

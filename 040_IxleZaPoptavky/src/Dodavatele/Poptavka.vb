@@ -1,6 +1,6 @@
 Imports Core
 Imports Core.NETCore
-Imports Core.Setting.Structures
+Imports Core.Shared.Setting.Structures
 
 Namespace Dodavatele
 Public Class Poptavka

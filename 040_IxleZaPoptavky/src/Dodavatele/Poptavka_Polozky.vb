@@ -179,7 +179,7 @@ Public Class Poptavka_Polozky
         Select Case Typ
             Case Core.Poptavky.Enums.TypPolozky.Produkt
                 Dim ID_new As Integer = Database.NewID("POPTAVKY_Polozky")
-                Dim frm As New IxleZa.Poptavky.Dodavatele.Add_Polozka_Zbozi(ID_new, Me.iIDPoptavka, Me.iIDDodavatel, Me.iIDPripad, True, False, "")
+                Dim frm As New IxleZa.Poptavky.Odberatele.Add_Polozka_Zbozi(ID_new, Me.iIDPoptavka, Me.iIDDodavatel, Me.iIDPripad, True, False, "")
                 Dim Result As System.Windows.Forms.DialogResult = frm.ShowDialog
                 If Result = Windows.Forms.DialogResult.OK Then
                     Nacist()
@@ -212,7 +212,7 @@ Public Class Poptavka_Polozky
         Select Case Core.Poptavky.Odberatele.UI.TypPolozky(CInt(Grd.Selected.Rows(0).Cells("ID").Value))
 
             Case Core.Poptavky.Enums.TypPolozky.Produkt
-                Dim frm As New IxleZa.Poptavky.Dodavatele.Add_Polozka_Zbozi(CInt(Grd.Selected.Rows(0).Cells("ID").Value), Me.iIDPoptavka, Me.iIDDodavatel, Me.iIDPripad, False, False, "")
+                Dim frm As New IxleZa.Poptavky.Odberatele.Add_Polozka_Zbozi(CInt(Grd.Selected.Rows(0).Cells("ID").Value), Me.iIDPoptavka, Me.iIDDodavatel, Me.iIDPripad, False, False, "")
                 Dim Result As DialogResult = frm.ShowDialog
                 If Result = Windows.Forms.DialogResult.OK Then
                     Nacist()

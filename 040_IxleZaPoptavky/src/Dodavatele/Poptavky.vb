@@ -111,8 +111,8 @@ Public Class Poptavky
 
 
         ' Chr(13) splits the caption over the two header lines set by ColHeaderLines.
-        e.Layout.Bands(0).Columns("Cislo").Header.Caption = PCL.LocalizedString(73) & Chr(13) & PCL.LocalizedString(74)
-        e.Layout.Bands(0).Columns("Datum").Header.Caption = PCL.LocalizedString(75) & Chr(13) & PCL.LocalizedString(76)
+        e.Layout.Bands(0).Columns("Cislo").Header.Caption = Translator.LocalizedString(73) & Chr(13) & Translator.LocalizedString(74)
+        e.Layout.Bands(0).Columns("Datum").Header.Caption = Translator.LocalizedString(75) & Chr(13) & Translator.LocalizedString(76)
         e.Layout.Bands(0).Columns("Odberatel").Header.Caption = "Odběratel"
         e.Layout.Bands(0).Columns("Stredisko").Header.Caption = "Středisko"
         e.Layout.Bands(0).Columns("Zavedl").Header.Caption = "Zavedl"

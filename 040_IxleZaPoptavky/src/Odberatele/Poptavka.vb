@@ -106,7 +106,7 @@ Namespace Odberatele
             ' The supplier, customer and recipient data are copied as text into the row. The
             ' stored inquiry keeps the values as of this save, not later changes to the partner or
             ' settings. Partner data is read in the main trading currency.
-            Dim AdrSidla As Core.Setting.Structures.Adresa = Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaSidla(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo)
+            Dim AdrSidla As Core.Shared.Setting.Structures.Adresa = Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaSidla(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo)
             Dim Odberatel As Core.NETCore.Partneri.Partner.PartnerData = Core.NETCore.Partneri.Partner.PartnerInfo(Me.AX_Zakaznik1.IDKontakt, Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
             Dim Prijemce As Core.NETCore.Partneri.Partner.PartnerData = Core.NETCore.Partneri.Partner.PartnerInfo(Me.AX_Zakaznik1.IDPrijemce, Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
 

@@ -117,15 +117,15 @@ Partial Class Poptavky
         Me.UltraToolbarsManager1.Toolbars.AddRange(New Infragistics.Win.UltraWinToolbars.UltraToolbar() {UltraToolbar2})
         Me.UltraToolbarsManager1.ToolbarSettings.GrabHandleStyle = Infragistics.Win.UltraWinToolbars.GrabHandleStyle.None
         Me.UltraToolbarsManager1.ToolbarSettings.ToolDisplayStyle = Infragistics.Win.UltraWinToolbars.ToolDisplayStyle.TextOnlyAlways
-        Appearance5.Image = Global.[My].Resources.Resources.Edit
+        Appearance5.Image = [My].Resources.Resources.Edit
         ButtonTool10.SharedProps.AppearancesSmall.Appearance = Appearance5
         ButtonTool10.SharedProps.Caption = "Otevřít"
         ButtonTool10.SharedProps.Tag = "<LS:107#>"
-        Appearance2.Image = Global.[My].Resources.Resources.Printer_16
+        Appearance2.Image = [My].Resources.Resources.Printer_16
         ButtonTool11.SharedProps.AppearancesSmall.Appearance = Appearance2
         ButtonTool11.SharedProps.Caption = "Tisk"
         ButtonTool11.SharedProps.Tag = "<LS:108#>"
-        Appearance3.Image = Global.[My].Resources.Resources.Export
+        Appearance3.Image = [My].Resources.Resources.Export
         ButtonTool12.SharedProps.AppearancesSmall.Appearance = Appearance3
         ButtonTool12.SharedProps.Caption = "Export"
         ButtonTool12.SharedProps.Tag = "<LS:109#>"
@@ -135,15 +135,15 @@ Partial Class Poptavky
         ButtonTool16.InstanceProps.IsFirstInGroup = True
         ButtonTool3.InstanceProps.IsFirstInGroup = True
         PopupMenuTool3.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {ButtonTool13, ButtonTool1, ButtonTool9, ButtonTool16, ButtonTool18, ButtonTool3})
-        Appearance4.Image = Global.[My].Resources.Resources.RefreshB_16
+        Appearance4.Image = [My].Resources.Resources.RefreshB_16
         ButtonTool17.SharedProps.AppearancesSmall.Appearance = Appearance4
         ButtonTool17.SharedProps.Caption = "Aktualizovat"
         ButtonTool17.SharedProps.Tag = "<LS:110#>"
-        Appearance1.Image = Global.[My].Resources.Resources._New
+        Appearance1.Image = [My].Resources.Resources._New
         ButtonTool4.SharedProps.AppearancesSmall.Appearance = Appearance1
         ButtonTool4.SharedProps.Caption = "Nová"
         ButtonTool4.SharedProps.Tag = "<LS:111#>"
-        Appearance6.Image = Global.[My].Resources.Resources.Delete
+        Appearance6.Image = [My].Resources.Resources.Delete
         ButtonTool14.SharedProps.AppearancesSmall.Appearance = Appearance6
         ButtonTool14.SharedProps.Caption = "Odstranit"
         ButtonTool14.SharedProps.Tag = "<LS:112#>"

@@ -37,6 +37,31 @@ Public Class [Global]
                 End Try
             End Get
         End Property
+        ''' <summary>
+        ''' Styl zaokrouhleni vydanych dokladu v mene IDMena (-1 hlavni obchodni mena): SET_ID
+        ''' 100042001; nenastaveny je bez zaokrouhleni.
+        ''' </summary>
+        Public ReadOnly Property RoundStyle(Optional ByVal IDMena As Integer = -1) As Core.Utils.Enums.RoundStyle
+            Get
+                Return CType(CInt(Val(Hodnota(100042001, "0"))), Core.Utils.Enums.RoundStyle)
+            End Get
+        End Property
+        ''' <summary>Typ zaokrouhleni vydanych dokladu (SET_ID 100042002); nenastaveny je matematicky.</summary>
+        Public ReadOnly Property RoundType(Optional ByVal IDMena As Integer = -1) As Core.Utils.Enums.RoundType
+            Get
+                Return CType(CInt(Val(Hodnota(100042002, "1"))), Core.Utils.Enums.RoundType)
+            End Get
+        End Property
+        Private Shared Function Hodnota(ByVal SetID As Integer, ByVal DefaultValue As String) As String
+            Core.[Shared].Service.VerifySetID(SetID, DefaultValue)
+            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@ID", SetID)
+                Return Trim(Cmd.ExecuteScalar & "")
+            Finally
+                NETCore.Database.Close(Cmd)
+            End Try
+        End Function
         ''' <summary>Zakladni splatnost prevodem ve dnech (nastaveni BaseMaturityWireTransfer).</summary>
         Public Shared ReadOnly Property BaseMaturityWT As Integer
             Get

@@ -8,6 +8,10 @@ Public Class AX_ObchodniPripad
 
     Public Enum AXFormat
         Classic = 0
+        LabelLink = 1
+        Full = 2
+        Popup = 3
+        LabeButtons = 4
     End Enum
 
     Friend WithEvents LblPripad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}
@@ -16,6 +20,9 @@ Public Class AX_ObchodniPripad
 
     Private iIDPripad As Integer = -1
     Private iReadOnly As Boolean
+
+    ''' <summary>Uzivatel vybral (nebo zrusil, ID -1) obchodni pripad.</summary>
+    Public Event SelectPripad(ByVal ID As Integer)
 
     Public Sub New()
         Controls.Add(LblPripad)
@@ -124,11 +131,15 @@ Public Class AX_ObchodniPripad
             frm.Controls.Add(grd)
             frm.Controls.Add(btnOK)
             frm.AcceptButton = btnOK
-            If frm.ShowDialog() = DialogResult.OK AndAlso grd.CurrentRow IsNot Nothing Then IDPripad = CInt(grd.CurrentRow.Cells("ID").Value)
+            If frm.ShowDialog() = DialogResult.OK AndAlso grd.CurrentRow IsNot Nothing Then
+                IDPripad = CInt(grd.CurrentRow.Cells("ID").Value)
+                RaiseEvent SelectPripad(iIDPripad)
+            End If
         End Using
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClear.Click
         IDPripad = -1
+        RaiseEvent SelectPripad(-1)
     End Sub
 End Class

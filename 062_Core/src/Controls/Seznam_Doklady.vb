@@ -8,6 +8,8 @@ Public Class Seznam_Doklady
     Public Enum FiltrKontaktu
         Vse = -1
         PouzeTahleFirma = 1
+        ''' <summary>Doklady, v nichz je partner odberatelem: doklady tehle firmy.</summary>
+        Odberatel = PouzeTahleFirma
     End Enum
 
     Public WithEvents Grd As New Core.IxleZaGrid With {.Dock = DockStyle.Fill}

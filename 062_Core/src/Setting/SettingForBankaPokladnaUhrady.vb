@@ -63,6 +63,51 @@ Public Class SettingForBankaPokladnaUhrady
         Return u
     End Function
 
+    ''' <summary>
+    ''' Ucet firmy pro doklady relace Session v mene MenaUctu (GLOBAL_BankovniUcty): ucet strediska
+    ''' relace, jinak kterykoli ucet v te mene, jinak ucet v hlavni obchodni mene; hlavni a platny
+    ''' prvni. Bez uctu prazdne texty a ID_Mena -1.
+    ''' </summary>
+    Public Overloads Shared ReadOnly Property BankovniUcet(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal MenaUctu As Integer) As Core.Shared.Setting.Structures.NastaveniBankovnihoUctu
+        Get
+            Dim u As New Core.Shared.Setting.Structures.NastaveniBankovnihoUctu With {.NazevBanky = "", .KodBanky = "", .ID_Mena = -1, .Mena = "", .Ucet_Predcisli = "", .Ucet_Cislo = "", .Ucet_Kompletni = "", .num_BLZ = "", .num_IBAN = "", .num_Swift = "", .Popis = "", .SystemoveCisloUctu = "", .CisloUctuProTisk = ""}
+            Dim dt As New DataTable
+            Using cn As SqlConnection = NETCore.Database.Connection
+                Dim cm As New SqlCommand("SELECT TOP 1 * FROM GLOBAL_BankovniUcty WHERE ID_Mena IN (@Mena, @Hlavni) ORDER BY CASE WHEN ID_Mena=@Mena THEN 0 ELSE 1 END, CASE WHEN ID_Stredisko=@Stredisko THEN 0 ELSE 1 END, isnull(Je_Platny,1) DESC, isnull(Je_Hlavni,0) DESC, ID", cn)
+                cm.Parameters.AddWithValue("@Mena", MenaUctu)
+                cm.Parameters.AddWithValue("@Hlavni", SettingForMenaKurz.HlavniObchodniMena)
+                cm.Parameters.AddWithValue("@Stredisko", If(Session Is Nothing, -1, Session.IDStredisko))
+                dt.Load(cm.ExecuteReader)
+            End Using
+            If dt.Rows.Count = 0 Then Return u
+            Dim r As DataRow = dt.Rows(0)
+            Dim b As BankUcet = Ucet(r)
+            u.NazevBanky = b.NazevBanky
+            u.KodBanky = b.KodBanky
+            u.ID_Mena = b.IDMena
+            u.Mena = b.Mena
+            u.Ucet_Predcisli = b.Ucet_Predcisli
+            u.Ucet_Cislo = b.Ucet_Cislo
+            u.Ucet_Kompletni = b.Ucet_Kompletni
+            u.SystemoveCisloUctu = Trim(r("CisloUctu_System") & "")
+            u.num_BLZ = Trim(r("BLZ") & "")
+            u.num_IBAN = b.num_IBAN
+            u.num_Swift = b.num_Swift
+            u.Popis = b.Popis
+            u.JeHlavni = Val(r("Je_Hlavni") & "") = 1
+            u.JePlatny = Val(r("Je_Platny") & "") = 1
+            u.VolbyTisku = CType(Val(r("VolbaTisku") & ""), Core.Shared.Setting.Enums.VolbyTiskuBankovnihoUctu)
+            ' Jako v Core.Shared: jina volba tisku nez ucet ci IBAN necha cislo pro tisk prazdne.
+            Select Case u.VolbyTisku
+                Case Core.Shared.Setting.Enums.VolbyTiskuBankovnihoUctu.TisknoutUcet
+                    u.CisloUctuProTisk = u.Ucet_Kompletni
+                Case Core.Shared.Setting.Enums.VolbyTiskuBankovnihoUctu.TisknoutIBAN
+                    u.CisloUctuProTisk = u.num_IBAN
+            End Select
+            Return u
+        End Get
+    End Property
+
     ''' <summary>Adresar, ve kterem import hleda soubory bankovnich vypisu.</summary>
     Public Shared ReadOnly Property AdresarProBankovniVypisy() As String
         Get

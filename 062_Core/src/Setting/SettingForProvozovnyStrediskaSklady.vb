@@ -5,7 +5,15 @@ Namespace Setting
 
         ''' <summary>Adresa sídla firmy (GLOBAL_SidloFirmy), pod níž středisko relace vystupuje.</summary>
         Public Shared Function AdresaSidla(ByVal Session As Object) As Core.Shared.Setting.Structures.Adresa
-            Dim s As InterfaceDefinition.RALMETECPartners.Adresa = Core.Shared.Sidla.Sidlo.AdresaSidla
+            Return Prevest(Core.Shared.Sidla.Sidlo.AdresaSidla)
+        End Function
+
+        ''' <summary>Adresa provozovny IDProvozovna (PROVOZOVNY; je-li jako sidlo nebo neni zadana, adresa sidla).</summary>
+        Public Shared Function AdresaProvozovny(ByVal Session As Object, ByVal IDProvozovna As Integer) As Core.Shared.Setting.Structures.Adresa
+            Return Prevest(Core.Shared.Sidla.Sidlo.AdresaProvozovny(IDProvozovna))
+        End Function
+
+        Private Shared Function Prevest(ByVal s As InterfaceDefinition.RALMETECPartners.Adresa) As Core.Shared.Setting.Structures.Adresa
             Dim a As New Core.Shared.Setting.Structures.Adresa
             a.Nazev = s.Nazev
             a.AdrUlice = s.AdrUlice

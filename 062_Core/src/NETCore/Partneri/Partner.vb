@@ -891,6 +891,14 @@ Public Class Partner
         Public IDCurrency As Integer
         Public NazevFirmy As String
         Public Adesa_PSC As String
+        Public nums_DIC As String
+        Public Adresa_Okres As String
+        Public Adresa_Kraj As String
+        Public Adresa_Stat As String
+        ''' <summary>Prvni telefon partnera (kontakt druhu TEL).</summary>
+        Public kontakt_Telefon As String
+        ''' <summary>Bankovni ucet partnera v mene IDCurrency.</summary>
+        Public BankovniUcet As Core.Shared.Setting.Structures.NastaveniBankovnihoUctu
     End Structure
 
     ''' <summary>Mena partnera (SYSTEM_Kontakty.ID_Mena); -1, kdyz nema zadnou.</summary>
@@ -904,14 +912,23 @@ Public Class Partner
     ''' Neexistujici partner da prazdne udaje.
     ''' </summary>
     Public Shared Function PartnerInfo(ByVal ID As Integer, ByVal IDCurrency As Integer) As PartnerData
-        Dim r As New PartnerData With {.ID = ID, .Nazev = "", .nums_ICO = "", .Adresa_Ulice = "", .Adresa_Mesto = "", .IDCurrency = IDCurrency, .NazevFirmy = "", .Adesa_PSC = ""}
-        Dim cm As New SqlCommand("SELECT NazevFirmy, ICO, Ulice, Mesto, PSC, ID_Mena FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
+        Dim r As New PartnerData With {.ID = ID, .Nazev = "", .nums_ICO = "", .Adresa_Ulice = "", .Adresa_Mesto = "", .IDCurrency = IDCurrency, .NazevFirmy = "", .Adesa_PSC = "",
+                                       .nums_DIC = "", .Adresa_Okres = "", .Adresa_Kraj = "", .Adresa_Stat = "", .kontakt_Telefon = ""}
+        Dim cm As New SqlCommand("SELECT NazevFirmy, ICO, Ulice, Mesto, PSC, ID_Mena, DIC, Okres, Kraj, Stat, " &
+                                 "(SELECT TOP 1 K.ObsahKontaktu FROM SYSTEM_Kontakty_SeznamKontaktu K JOIN a_Ciselnik T ON K.TypKontaktuID=T.ID WHERE K.KontaktID=SYSTEM_Kontakty.ID AND T.CiselnikID=@Druhy AND T.Val_2='TEL' ORDER BY K.ID) AS Telefon " &
+                                 "FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
         Dim rd As SqlDataReader = Nothing
         Try
             cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@Druhy", Import.CiselnikDruhuKontaktu)
             rd = cm.ExecuteReader
             If rd.Read Then
                 r.Nazev = Trim(rd("NazevFirmy") & "")
+                r.nums_DIC = Trim(rd("DIC") & "")
+                r.Adresa_Okres = Trim(rd("Okres") & "")
+                r.Adresa_Kraj = Trim(rd("Kraj") & "")
+                If Val(rd("Stat") & "") > 0 Then r.Adresa_Stat = Core.Shared.Country.Country(CInt(Val(rd("Stat") & ""))).CountryName & ""
+                r.kontakt_Telefon = Trim(rd("Telefon") & "")
                 r.nums_ICO = Trim(rd("ICO") & "")
                 r.Adresa_Ulice = Trim(rd("Ulice") & "")
                 r.Adresa_Mesto = Trim(rd("Mesto") & "")
@@ -922,6 +939,7 @@ Public Class Partner
         Finally
             Database.Close(rd, cm)
         End Try
+        r.BankovniUcet = BankovniUcet(ID, r.IDCurrency)
         Return r
     End Function
 #End Region

@@ -235,6 +235,10 @@ Public Class User
         Licence = 9
         PrehledZavazky = 10
         PrehledPohledavky = 11
+        ''' <summary>Seznam poptavek zakazniku (cast Poptavky).</summary>
+        SEZNAM_POPTAVEK_ODBERATELU = 12
+        ''' <summary>Balíky pohledávek (cast Pohledavky) se ridi sekci kartoteky skladu.</summary>
+        KartotekaSkladu = 13
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -303,6 +307,16 @@ Public Class User
         OvlastniSpravceStredisek = 46
         PverenaProvozovna = 47
         PripojenaStrediska = 48
+        ''' <summary>Seznam poptavek zakazniku (cast Poptavky): partneri, jejichz je uzivatel vlastnikem;
+        ''' stredisko relace; stredisko relace s pripojenymi; stredisko uzivatele; stredisko uzivatele
+        ''' s pripojenymi.</summary>
+        pouze_jen_vlastni_pobocky = DataVLastnich
+        pouze_svoje_stredisko = DataStrediska
+        pouze_svoje_stredisko_s_dceriny = DataStrediskaSPripojenymi
+        Bez_jakhokoliv_omezeni_jako_Pouze_jen_vlastni_pobocky = 49
+        Bez_jakhokoliv_omezeni_jako_Pouze_svoje_stredisko_s_dceriny = 50
+        ''' <summary>Baliky pohledavek jen partneru, jejichz je uzivatel vlastnikem.</summary>
+        ZobrazitPouzeOdpovedne = 51
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

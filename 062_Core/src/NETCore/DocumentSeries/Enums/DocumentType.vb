@@ -6,5 +6,13 @@ Public Enum DocumentType
     NakladoveListDoprava = 800001
     Code_NakladovyListPokladnySkladovy = 800002
     Synaptic_Prevod = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Prevod
+    ''' <summary>Poptavka od zakaznika (cast Poptavky, Odberatele).</summary>
+    Poptavka = Core.[Shared].DocumentSeries.Enums.DocumentType.PoptavkaOdberatele
+    ''' <summary>Poptavka vydana dodavateli (cast Poptavky, Dodavatele).</summary>
+    PoptavkaVydana = Core.[Shared].DocumentSeries.Enums.DocumentType.PoptavkaDodavateli
+    ''' <summary>Pohledavka (doklad typu 6, ktery generator neplaticu sklada z faktur).</summary>
+    Pohledavka = Core.[Shared].DocumentSeries.Enums.DocumentType.Pohledavka
+    ''' <summary>Balik pohledavek (DOKLADY_Pohledavky_Baliky). Cislo je odhad: kod ho neukazuje.</summary>
+    PohledavkyPB = 15562
 End Enum
 End Namespace

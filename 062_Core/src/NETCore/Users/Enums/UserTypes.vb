@@ -17,6 +17,8 @@ Public Enum UserTypes
     Obchodnik = 3
     ''' <summary>Obchodnici, jako Obchodnik.</summary>
     Salesman = 3
+    ''' <summary>Obchodni zastupci, jako Obchodnik.</summary>
+    ObchodníZástupce = 3
     ''' <summary>Osoby s pokladnou (UZIVATELE.Is_Pokladna).</summary>
     Cashdesk = 4
     Pokladník = Cashdesk
