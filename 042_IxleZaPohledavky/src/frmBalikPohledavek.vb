@@ -177,6 +177,7 @@ Public Class frmBalikPohledavek
 
 
             Command.ExecuteNonQuery()
+            Core.NETCore.Database.Close(Command)
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
