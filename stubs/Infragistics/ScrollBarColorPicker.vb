@@ -1,6 +1,6 @@
 ' Stand-in for Infragistics (Infragistics.Win.UltraWinScrollBar.UltraScrollBar,
-' Infragistics.Win.UltraWinEditors.UltraColorPicker, Infragistics.UltraChart.Shared.Events): the
-' scroll bar and colour editor that 041's chart settings panel holds, and the chart's data point
+' Infragistics.UltraChart.Shared.Events): the
+' scroll bar that 041's chart settings panel holds, and the chart's data point
 ' events. Written from what the project's files call.
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -63,27 +63,6 @@ Namespace Infragistics.Win.UltraWinScrollBar
         End Sub
         Public ReadOnly Property ScrollBarInfo As ScrollBarInfo
         Public Property NonAutoSize As Size
-    End Class
-End Namespace
-
-Namespace Infragistics.Win.UltraWinEditors
-    ''' <summary>A text editor that holds a colour: Value is the colour, its name is shown as the text.</summary>
-    Public Class UltraColorPicker
-        Inherits UltraTextEditor
-        Private _color As Color = Color.Black
-        Public Event ColorChanged As EventHandler
-        Public Overrides Property Value As Object
-            Get
-                Return _color
-            End Get
-            Set(value As Object)
-                Dim c As Color = If(TypeOf value Is Color, DirectCast(value, Color), Color.Empty)
-                If c = _color Then Return
-                _color = c
-                Text = c.Name
-                RaiseEvent ColorChanged(Me, EventArgs.Empty)
-            End Set
-        End Property
     End Class
 End Namespace
 

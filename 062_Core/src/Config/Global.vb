@@ -41,7 +41,7 @@ Public Class [Global]
         ''' Zaokrouhleni castek dokladu v mene IDMena (-1: hlavni obchodni mena): na tolik mist, kolik
         ''' desetinnych mist ma format meny (a_Ciselnik.Val_3, napr. #,##0.00 na setiny).
         ''' </summary>
-        Public Function RoundStyle(ByVal IDMena As Integer) As Utils.Enums.RoundStyle
+        Public Function RoundStyle(Optional ByVal IDMena As Integer = -1) As Utils.Enums.RoundStyle
             If IDMena < 1 Then IDMena = Setting.SettingForMenaKurz.HlavniObchodniMena
             Dim Cmd As New SqlCommand("SELECT Val_3 FROM a_Ciselnik WHERE ID=@ID", NETCore.Database.Connection)
             Try
@@ -54,7 +54,7 @@ Public Class [Global]
             End Try
         End Function
         ''' <summary>Smer zaokrouhleni castek dokladu v mene IDMena: matematicky.</summary>
-        Public Function RoundType(ByVal IDMena As Integer) As Utils.Enums.RoundType
+        Public Function RoundType(Optional ByVal IDMena As Integer = -1) As Utils.Enums.RoundType
             Return Utils.Enums.RoundType.Matematicky
         End Function
         ''' <summary>Zakladni splatnost prevodem ve dnech (nastaveni BaseMaturityWireTransfer).</summary>

@@ -29,6 +29,12 @@ Public Module DokladyUI
         Return Vybrat(IDPartner, Typy, DatumOd, DatumDo, StavUhrady)
     End Function
 
+    ''' <summary>Doklady partnera IDPartner ve stavu uhrady StavUhrady, jako ListGroup vyse bez dat.</summary>
+    Public Function ListGroup(ByVal IDPartner As Integer, ByVal Filtr As Seznam_Doklady.FiltrKontaktu, ByVal Prijate As Boolean, ByVal Vydane As Boolean,
+                              ByVal Zapocty As Boolean, ByVal Factoring As Boolean, ByVal Interni As Boolean, ByVal StavUhrady As Vydane.Enums.StavUhrady) As List(Of Integer)
+        Return ListGroup(IDPartner, Filtr, Prijate, Vydane, Zapocty, Factoring, Interni, False, Nothing, Nothing, StavUhrady)
+    End Function
+
     ''' <summary>Vydane (Vydane True) nebo prijate doklady vsech partneru, jako ListGroup.</summary>
     Public Function ListGroup(ByVal Vydane As Boolean, ByVal DatumOd As Date, ByVal DatumDo As Date, ByVal StavUhrady As Vydane.Enums.StavUhrady) As List(Of Integer)
         Return Vybrat(-1, New List(Of Integer) From {If(Vydane, 2, 1)}, DatumOd, DatumDo, StavUhrady)

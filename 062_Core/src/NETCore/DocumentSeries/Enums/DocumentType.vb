@@ -13,5 +13,13 @@ Public Enum DocumentType
     ''' <summary>Interni doklad (InterniDoklad.Create).</summary>
     InterniDoklad = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_interni
     Smlouvy = Core.[Shared].DocumentSeries.Enums.DocumentType.Smlouva
+    ''' <summary>Poptavka od zakaznika (cast Poptavky, Odberatele).</summary>
+    Poptavka = Core.[Shared].DocumentSeries.Enums.DocumentType.PoptavkaOdberatele
+    ''' <summary>Poptavka vydana dodavateli (cast Poptavky, Dodavatele).</summary>
+    PoptavkaVydana = Core.[Shared].DocumentSeries.Enums.DocumentType.PoptavkaDodavateli
+    ''' <summary>Pohledavka (doklad typu 6, ktery generator neplaticu sklada z faktur).</summary>
+    Pohledavka = Core.[Shared].DocumentSeries.Enums.DocumentType.Pohledavka
+    ''' <summary>Balik pohledavek (DOKLADY_Pohledavky_Baliky). Cislo je odhad: kod ho neukazuje.</summary>
+    PohledavkyPB = 15562
 End Enum
 End Namespace
