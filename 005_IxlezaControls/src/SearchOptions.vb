@@ -63,4 +63,6 @@ Public Enum SearchOptions
     StartText = StartWith
     NotSet = StartWith
     NoOption = StartWith
+    ' Full-like search of 039's asset list: the stored value contains the entered value.
+    Fulllike = Contains
 End Enum

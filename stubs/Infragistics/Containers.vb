@@ -132,6 +132,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Property Control As Control
         Public Property ControlName As String
         Public Property DropDownArrowStyle As DropDownArrowStyle
+        Public Property AllowTearaway As Boolean
         Friend Overrides Function MakeItem(inMenu As Boolean) As ToolStripItem
             If Control Is Nothing AndAlso Not String.IsNullOrEmpty(ControlName) AndAlso Manager IsNot Nothing AndAlso Manager.DockWithinContainer IsNot Nothing Then
                 Control = Manager.DockWithinContainer.Controls.Find(ControlName, True).FirstOrDefault

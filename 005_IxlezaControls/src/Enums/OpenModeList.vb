@@ -28,5 +28,7 @@ Namespace Enums
         NewRecord = _New
         EditT = _Edit
         EditRecord = _Edit
+        EditOpenMode = _Edit
+        ReadOnlyMode = 3
     End Enum
 End Namespace

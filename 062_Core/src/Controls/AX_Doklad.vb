@@ -11,6 +11,8 @@ Public Class AX_Doklad
         [Double] = 3
         ' Jmeno, ktere uklada navrhar 046 (Karta_CRM).
         BSP = Standard
+        ' Jmeno, ktere uklada navrhar 039 (FrmPohyb).
+        u = Standard
     End Enum
 
     Friend WithEvents LblDoklad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

@@ -10,6 +10,14 @@ Public Class UtilsNumeric
         Public Cislo_Zaokrouhlene As Double
     End Structure
 
+    ''' <summary>Vysledek zaokrouhleni, jak ho jmenuje karta majetku (039).</summary>
+    Public Structure RoundedNumber
+        Public Cislo_Zaokrouhlene As Double
+        Public Shared Widening Operator CType(ByVal r As RoundResult) As RoundedNumber
+            Return New RoundedNumber With {.Cislo_Zaokrouhlene = r.Cislo_Zaokrouhlene}
+        End Operator
+    End Structure
+
     ''' <summary>
     ''' Zaokrouhli Cislo. Volajici davaji zpusob (matematicky, nahoru, dolu, bankovni) a rad
     ''' (setiny, jednotky, stovky ...) v libovolnem z obou parametru: hodnota 100 + n je rad

@@ -70,5 +70,13 @@ Public Class Series
             Return Trim(rd("Predpona") & "") & (CInt(Val(rd("Posledni") & "")) + Dalsi).ToString.PadLeft(CInt(Val(rd("PocetMist") & "")), "0"c)
         End Using
     End Function
+    ''' <summary>
+    ''' Konecne cislo rady druhu Druh pro doklad s datem Datum (precislovani majetku podle data
+    ''' porizeni). Rady nejsou vedene po letech, cislo je tedy dalsi cislo rady.
+    ''' </summary>
+    Public Shared Function GetFinalSeriesForDate(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal Druh As Enums.DocumentType, ByVal Datum As Date) As String
+        Return GetFinalSeries(Session, Druh).Number
+    End Function
+
 End Class
 End Namespace

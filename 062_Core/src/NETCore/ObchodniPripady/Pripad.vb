@@ -18,5 +18,15 @@ Public MustInherit Class Pripad
     Public MustOverride Function List(ByVal IDPartner As Integer) As Integer
     Public MustOverride Function List() As Integer
 
+    ''' <summary>Odstrani pripad ID i jeho vazby na doklady (PRIPADY_Doklady).</summary>
+    Public Shared Sub Delete(ByVal ID As Integer)
+        For Each Prikaz In {"DELETE PRIPADY_Doklady WHERE ID_Pripad=@ID", "DELETE PRIPADY WHERE ID=@ID"}
+            Dim cm As New SqlCommand(Prikaz, Database.Connection)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+            Database.Close(cm)
+        Next
+    End Sub
+
 End Class
 End Namespace

@@ -235,6 +235,8 @@ Public Class User
         Licence = 9
         PrehledZavazky = 10
         PrehledPohledavky = 11
+        ''' <summary>Seznam obchodnich pripadu (051).</summary>
+        ObchodniPripady = 12
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -303,6 +305,8 @@ Public Class User
         OvlastniSpravceStredisek = 46
         PverenaProvozovna = 47
         PripojenaStrediska = 48
+        ''' <summary>Obchodni pripady: jen pripady partneru (a jejich provozoven), jejichz vlastnikem je uzivatel.</summary>
+        SledovatUzivateleRoleZastupyObohchPripady = 49
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

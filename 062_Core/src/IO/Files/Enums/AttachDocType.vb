@@ -29,5 +29,13 @@ Public Enum AttachDocType
     Prijmovy_pokladní_dokald = 7
     PrijmovyDoklad = 7
     VydajovyPokladni_doklad = 7
+    ''' <summary>Zadny druh (jako Undefined).</summary>
+    None = -1
+    ''' <summary>Prilohy karty majetku; seznam majetku pocita prilohy druhu 12.</summary>
+    Majetek = 12
+    ''' <summary>Prilohy obchodniho pripadu.</summary>
+    ObchodniPripadFile = 51
+    ''' <summary>Druh neurcen (karta majetku ho nastavi v Nacist).</summary>
+    UNSPECIFIEDDOCTYPE = -1
 End Enum
 End Namespace

@@ -10,6 +10,8 @@ Public Class AX_Predkontace
         Standard = 0
         Cislo = 1
         CisloNazev = 2
+        ' Jmeno, ktere uklada navrhar 039 (karta majetku): cislo a nazev.
+        Properties = CisloNazev
     End Enum
 
     ''' <summary>Vybrany ucet.</summary>
