@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MenuSplitterV
     Inherits System.Windows.Forms.UserControl
 
