@@ -22,7 +22,7 @@ Public Class StandInConnectFile
         Dim Attributes As String(,) = {
                 {"ScriptName", IO.Path.GetFileNameWithoutExtension(FileName)},
                 {"Data_Server", Server}, {"Data_Database", Database}, {"Data_Login", Login}, {"Data_Password", Password}, {"Data_TimeOut", "30"},
-                {"UseSameDatasource", "1"}, {"ConnectionPooling", "1"}, {"PoolMinSize", "1"}, {"PoolMaxSize", "20"},
+                {"UseSameDatasource", "1"}, {"ConnectionPooling", "1"}, {"PoolMinSize", "1"}, {"PoolMaxSize", "100"},
                 {"Files_Server", Server}, {"Files_Database", Database}, {"Files_Login", Login}, {"Files_Password", Password}, {"Files_TimeOut", "30"}}
         For i As Integer = 0 To Attributes.GetLength(0) - 1
             Node.SetAttribute(Attributes(i, 0), Attributes(i, 1))

@@ -66,4 +66,6 @@ Public Enum SearchOptions
     Note = StartWith
     Internal = StartWith
     CodeAndDes = StartWith
+    ' Full-like search of 039's asset list: the stored value contains the entered value.
+    Fulllike = Contains
 End Enum

@@ -31,5 +31,7 @@ Namespace Enums
         Adding = _New
         Updating = _Edit
         CheckAccess = _Edit
+        EditOpenMode = _Edit
+        ReadOnlyMode = 3
     End Enum
 End Namespace

@@ -13,6 +13,8 @@ Public Class AX_Doklad
         BSP = Standard
         FormatFromForm = Standard
         VPF_CisloDokladu = Standard
+        ' Jmeno, ktere uklada navrhar 039 (FrmPohyb).
+        u = Standard
     End Enum
 
     Friend WithEvents LblDoklad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

@@ -246,6 +246,8 @@ Public Class User
         SEZNAM_POPTAVEK_ODBERATELU = 12
         ''' <summary>Balíky pohledávek (cast Pohledavky) se ridi sekci kartoteky skladu.</summary>
         KartotekaSkladu = 13
+        ''' <summary>Seznam obchodnich pripadu (051).</summary>
+        ObchodniPripady = 12
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -356,6 +358,8 @@ Public Class User
         Bez_jakhokoliv_omezeni_jako_Pouze_svoje_stredisko_s_dceriny = 50
         ''' <summary>Baliky pohledavek jen partneru, jejichz je uzivatel vlastnikem.</summary>
         ZobrazitPouzeOdpovedne = 51
+        ''' <summary>Obchodni pripady: jen pripady partneru (a jejich provozoven), jejichz vlastnikem je uzivatel.</summary>
+        SledovatUzivateleRoleZastupyObohchPripady = 49
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

@@ -39,5 +39,11 @@ Public Enum AttachDocType
     ''' <summary>Prilohy a poznamky smlouvy (SMLOUVY); seznam smluv pocita prilohy tohoto druhu.</summary>
     Smlouvy = 48
     Smlouva = Smlouvy
+    ''' <summary>Prilohy karty majetku; seznam majetku pocita prilohy druhu 12.</summary>
+    Majetek = 12
+    ''' <summary>Prilohy obchodniho pripadu.</summary>
+    ObchodniPripadFile = 51
+    ''' <summary>Druh neurcen (karta majetku ho nastavi v Nacist).</summary>
+    UNSPECIFIEDDOCTYPE = -1
 End Enum
 End Namespace

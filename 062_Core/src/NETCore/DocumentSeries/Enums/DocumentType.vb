@@ -21,5 +21,11 @@ Public Enum DocumentType
     Pohledavka = Core.[Shared].DocumentSeries.Enums.DocumentType.Pohledavka
     ''' <summary>Balik pohledavek (DOKLADY_Pohledavky_Baliky). Cislo je odhad: kod ho neukazuje.</summary>
     PohledavkyPB = 15562
+    ' Majetek (039) a obchodni pripady (051): rady, jak je vede 038.
+    Majetek = Core.[Shared].DocumentSeries.Enums.DocumentType.majetek
+    MAJ_Majetek = Majetek
+    MajetekFirma = Majetek
+    ObchodniPripad = Core.[Shared].DocumentSeries.Enums.DocumentType.ObchodniPripad
+    Pripad = ObchodniPripad
 End Enum
 End Namespace
