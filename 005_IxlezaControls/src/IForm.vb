@@ -162,6 +162,11 @@ Public Class IForm
         End Try
     End Sub
 
+    ''' <summary>Text PropertyName tohoto formulare v jazyce aplikace (TSaver), jinak DefaultText.</summary>
+    Public Function LoadObject(ByVal PropertyName As String, ByVal DefaultText As String) As String
+        Return TSaver.LoadObject(Me, PropertyName, DefaultText)
+    End Function
+
 #Region "Disable Animations"
 
     Public Function GetComponents(ByVal frm As Control) As List(Of Component)

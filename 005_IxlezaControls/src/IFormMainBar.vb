@@ -892,6 +892,7 @@ Public Class IFormMainBar
         DefaultValue = 0
         Manualni = 0
         OpenEnd = 0
+        All = 0
         ThisDay = 1
         Day = 1
         IncludingToday = 1

@@ -58,6 +58,7 @@ Public Enum SearchOptions
     scoClearBeforeSearch = StartWith
     [Equals] = Exact
     All = Contains
+    SearchInAllFields = Contains
     TOSTART = StartWith
     Standard = StartWith
     StartText = StartWith

@@ -378,7 +378,7 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
 
             ' Linked payments are removed before the document itself, and a failure here stops the
             ' deletion.
-            If Core.NETCore.Uhrady.Uhrada.DeleteByPaymentID(ID) = False Then
+            If Core.Uhrady.Uhrada.DeleteByPaymentID(ID) = False Then
                 Return False
             End If
 

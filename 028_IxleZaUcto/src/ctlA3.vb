@@ -63,13 +63,13 @@ Public Class ctlA3
 
         ' Brand cells are grey when the supplier does not match items by brand. Both branches set
         ' the colour so that a later layout pass for another supplier resets it.
-        If Not Partneri.Dodavatel.Dodavatel.UseBrandResolution(Me.iIDSupplier) Then
+        If Not NETCore.Partneri.Dodavatel.Dodavatel.UseBrandResolution(Me.iIDSupplier) Then
             e.Layout.Bands(0).Columns("Znacka").CellAppearance.ForeColor = Color.DarkGray
         Else
             e.Layout.Bands(0).Columns("Znacka").CellAppearance.ForeColor = Color.Black
         End If
 
-        If Not Partneri.Dodavatel.Dodavatel.UsePrefixResolution(Me.iIDSupplier) Then
+        If Not NETCore.Partneri.Dodavatel.Dodavatel.UsePrefixResolution(Me.iIDSupplier) Then
             e.Layout.Bands(0).Columns("Prefix").CellAppearance.ForeColor = Color.DarkGray
         Else
             e.Layout.Bands(0).Columns("Prefix").CellAppearance.ForeColor = Color.Black
@@ -77,7 +77,7 @@ Public Class ctlA3
 
         ' Bold follows the same check as the colour, so a matched column is black and bold and an
         ' unmatched one is grey and plain.
-        If Partneri.Dodavatel.Dodavatel.UsePrefixResolution(Me.iIDSupplier) Then
+        If NETCore.Partneri.Dodavatel.Dodavatel.UsePrefixResolution(Me.iIDSupplier) Then
             e.Layout.Bands(0).Columns("Prefix").CellAppearance.FontData.Bold = DefaultableBoolean.True
         Else
             e.Layout.Bands(0).Columns("Prefix").CellAppearance.FontData.Bold = DefaultableBoolean.False
@@ -85,7 +85,7 @@ Public Class ctlA3
 
         e.Layout.Bands(0).Columns("Cizi_Kod").CellAppearance.FontData.Bold = DefaultableBoolean.True
 
-        If Partneri.Dodavatel.Dodavatel.UseBrandResolution(Me.iIDSupplier) Then
+        If NETCore.Partneri.Dodavatel.Dodavatel.UseBrandResolution(Me.iIDSupplier) Then
             e.Layout.Bands(0).Columns("Znacka").CellAppearance.FontData.Bold = DefaultableBoolean.True
         Else
             e.Layout.Bands(0).Columns("Znacka").CellAppearance.FontData.Bold = DefaultableBoolean.False

@@ -90,7 +90,7 @@ Public Class AddPrikazPolozka
         Try
             ' Before loading finishes, no question is asked and nothing is overwritten.
             If Loaded Then
-                If UI.MsgboxTranslated("Přejete si doplnit informace o zákazníkovi?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then
+                If Ixleza.Controls.UI.MsgboxTranslated("Přejete si doplnit informace o zákazníkovi?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then
                     Return
                 End If
 
@@ -108,7 +108,7 @@ Public Class AddPrikazPolozka
     Private Sub btnCopyInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopyInfo.Click
         Try
             If Loaded Then
-                If UI.MsgboxTranslated("Přejete si doplnit informace o zákazníkovi?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then
+                If Ixleza.Controls.UI.MsgboxTranslated("Přejete si doplnit informace o zákazníkovi?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then
                     Return
                 End If
 
@@ -175,7 +175,7 @@ Public Class AddPrikazPolozka
         'kontrola čísla účtu
         If Val(TxtUcetCislo.Text) = 0 Then
 
-            UI.MsgboxTranslated("Číslo účtu protistrany musí být uvedeno.", MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated("Číslo účtu protistrany musí být uvedeno.", MsgBoxStyle.Information, Nothing, "")
             TxtUcetCislo.Focus()
             Valid = False
             Exit Sub
@@ -183,7 +183,7 @@ Public Class AddPrikazPolozka
 
         'kontrola kód banky
         If Val(TxtKodBanky.Text) = 0 Then
-            UI.MsgboxTranslated("Kód banky protistrany musí být uveden.", MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated("Kód banky protistrany musí být uveden.", MsgBoxStyle.Information, Nothing, "")
             TxtKodBanky.Focus()
             Valid = False
             Exit Sub
@@ -191,7 +191,7 @@ Public Class AddPrikazPolozka
 
         'kontrola variabilního symbolu
         If Val(TxtVariabil.Text) = 0 Then
-            UI.MsgboxTranslated("Variabilní symbol musí být vyplněn.", MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated("Variabilní symbol musí být vyplněn.", MsgBoxStyle.Information, Nothing, "")
             TxtVariabil.Focus()
             Valid = False
             Exit Sub
@@ -199,7 +199,7 @@ Public Class AddPrikazPolozka
 
         'kontrola částky
         If Val(nm_Castka.Value) = 0 Then
-            UI.MsgboxTranslated("Částka musí být uvedena.", MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated("Částka musí být uvedena.", MsgBoxStyle.Information, Nothing, "")
             nm_Castka.Focus()
             Valid = False
             Exit Sub

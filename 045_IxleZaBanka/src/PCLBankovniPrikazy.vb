@@ -65,7 +65,7 @@ Public Class PCLBankovniPrikazy
 
             If IDs.Count > 0 Then
                 If Not TestOneCurrency(IDs) Then
-                    MsgboxTranslated("Pro vytvoření příkazu musí být všechny označené doklady ve stejné měně platby.", MsgBoxStyle.Information)
+                    Ixleza.Controls.UI.MsgboxTranslated("Pro vytvoření příkazu musí být všechny označené doklady ve stejné měně platby.", MsgBoxStyle.Information)
                     Return -1
                 End If
 
@@ -128,7 +128,7 @@ Public Class PCLBankovniPrikazy
         Dim cmd As New SqlClient.SqlCommand
         cmd.Connection = Core.NETCore.Database.Connection
         Try
-            Dim ucetinfo As BankUcet = Core.Setting.SettingForBankaPokladnaUhrady.get_DetailBankovnihoUctu(IDUcet)
+            Dim ucetinfo As BankUcet = Core.Setting.SettingForBankaPokladnaUhrady.DetailBankovnihoUctu(IDUcet)
             Dim IDPrikaz As Integer = Core.NETCore.Database.NewID("BANKA_Prikazy")
             'založení hlavičky
             cmd.CommandText = _
@@ -203,7 +203,7 @@ Public Class PCLBankovniPrikazy
         cmd.Connection = Core.NETCore.Database.Connection
         Try
             Dim IDUcetZdroj As Integer = Core.NETCore.Banka.BankovniPrikaz.IDUcet(IDPrikaz)
-            Dim ucetinfo As BankUcet = Core.Setting.SettingForBankaPokladnaUhrady.get_DetailBankovnihoUctu(IDUcetZdroj)
+            Dim ucetinfo As BankUcet = Core.Setting.SettingForBankaPokladnaUhrady.DetailBankovnihoUctu(IDUcetZdroj)
             Dim ucetinfoCil As Core.NETCore.Partneri.Partner.BankovniUcetPartnera = Core.NETCore.Partneri.Partner.BankovniUcetInfo(IDUcetCil)
 
             ' The same pattern as Create: NewID returns the row ID, and the UPDATE fills that row

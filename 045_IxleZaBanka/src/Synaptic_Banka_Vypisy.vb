@@ -6,6 +6,7 @@ Imports Core.Enums
 Imports Core.NETCore.Banka
 Imports Core.NETCore.Partneri
 Imports Core.NETCore.UI
+Imports IxleZa.Banka.Translator
 
 Public Class Synaptic_Banka_Vypisy
 

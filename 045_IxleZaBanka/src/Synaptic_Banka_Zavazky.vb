@@ -398,7 +398,7 @@ Public Class Synaptic_Banka_Zavazky
                     Open()
 
                 Case "OpenAK"                                            ' Open CARDS
-                    Partneri.Partner.GetNew.Open(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "")
+                    NETCore.Partneri.Partner.GetNew.Open(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "")
                 Case "Export"
 
                     If Core.NETCore.Users.AccessRightManager.OveritOpravneni(192) = False Then Exit Sub
@@ -482,7 +482,7 @@ Public Class Synaptic_Banka_Zavazky
 
             Case "karta"
                 If Grd.Selected.Rows.Count > 0 Then
-                    Partneri.Partner.GetNew.Open(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "")
+                    NETCore.Partneri.Partner.GetNew.Open(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "")
                 End If
 
             Case "makeprikazkuhrade"

@@ -361,7 +361,7 @@ Public Class Vypis
             "IBANProtistrana='" & CorrectSQLString(Item.IBANProtistrana, 30) & "', " & _
             "Swift='" & CorrectSQLString(Item.Swift, 11) & "', " & _
             "SwiftProtistrana='" & CorrectSQLString(Item.SwiftProtistrana, 11) & "', " & _
-            "ID_Kontakt=" & Partneri.Partner.SearchByBankAccount(Item.UcetProtistranaCislo.ToString, Core.Enums.MetodaHledani.Obsahuje) & " " & _
+            "ID_Kontakt=" & NETCore.Partneri.Partner.SearchByBankAccount(Item.UcetProtistranaCislo.ToString, Core.Enums.MetodaHledani.Obsahuje) & " " & _
             "WHERE ID=" & NewIDPolozka
             cmd.ExecuteNonQuery()
         Catch ex As Exception

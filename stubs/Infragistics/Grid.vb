@@ -141,6 +141,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property FixedHeaderIndicator As FixedHeaderIndicator
         Public Property GroupByColumnsHidden As Object
         Public Property GroupByRowAppearance As New Appearance
+        Public Property GroupByRowDescriptionMask As String
         Public Property SelectTypeGroupByRow As SelectType
         Public Property GroupByRowInitialExpansionState As GroupByRowInitialExpansionState
         Public Property GroupBySummaryDisplayStyle As GroupBySummaryDisplayStyle

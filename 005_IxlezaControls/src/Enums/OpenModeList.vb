@@ -28,5 +28,8 @@ Namespace Enums
         NewRecord = _New
         EditT = _Edit
         EditRecord = _Edit
+        oclAdd = _New
+        oclEdit = _Edit
+        Editace = _Edit
     End Enum
 End Namespace

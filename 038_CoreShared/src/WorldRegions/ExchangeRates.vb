@@ -36,6 +36,7 @@ Public Class ExchangeRates
         DateAndRange = _base
         ' Names the parts use for the same uses.
         COMMON = _base
+        Pokladna = Payment
         BasicCurrency = _base
         Supplier = BuyPriceCalculation
         GetPurchasePrice = BuyPriceCalculation

@@ -26,6 +26,7 @@ Public Class Seznam_Doklady
     Public Property ViewInterniDoklady As Boolean = True
     Public Property ViewFactoring As Boolean = True
     Public Property ViewZapocty As Boolean = True
+    Public Property ShowTemporaryPayments As Boolean = False
     Public Property ViewPrijateDodaciListy As GrmGetDoklady.ZobrazeniDodacichListu = GrmGetDoklady.ZobrazeniDodacichListu.Vse
     Public Property ViewStavUhrady As NETCore.Doklady.Vydane.Enums.StavUhrady = NETCore.Doklady.Vydane.Enums.StavUhrady.Vse
 

@@ -88,6 +88,30 @@ Namespace Uhrady
         If IDDoklad > 0 Then Prepocitat(IDDoklad)
     End Sub
 
+    ''' <summary>
+    ''' Smaže všechny úhrady, které zapsal pokladní doklad IDPlatba (příjmový nebo výdajový), a
+    ''' spočte znovu stav úhrady jejich dokladů. False, když se to nepovedlo.
+    ''' </summary>
+    Public Shared Function DeleteByPaymentID(ByVal IDPlatba As Integer) As Boolean
+        Try
+            Dim dt As New DataTable
+            Using cn As SqlConnection = NETCore.Database.Connection
+                Dim cm As New SqlCommand("SELECT ID FROM DOKLADY_Uhrady WHERE ID_Uhrada=@ID AND ID_Uhrada_Typ IN (@P, @V)", cn)
+                cm.Parameters.AddWithValue("@ID", IDPlatba)
+                cm.Parameters.AddWithValue("@P", CInt(NETCore.Payments.Enums.PaymentDocTypes.Receipt))
+                cm.Parameters.AddWithValue("@V", CInt(NETCore.Payments.Enums.PaymentDocTypes.Vydajovy))
+                dt.Load(cm.ExecuteReader)
+            End Using
+            For Each r As DataRow In dt.Rows
+                Delete(CInt(r("ID")))
+            Next
+            Return True
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Return False
+        End Try
+    End Function
+
     ''' <summary>Stav úhrady dokladu (Je_Uhrazeno) podle jeho úhrad; doklad ve zpracování zůstává.</summary>
     Private Shared Sub Prepocitat(ByVal IDDoklad As Integer)
         If NETCore.Doklady.UniversalController.StavZavazku(IDDoklad) = NETCore.Doklady.UniversalController.StavyZavazku.VeZpracovani AndAlso

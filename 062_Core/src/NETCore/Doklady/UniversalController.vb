@@ -33,6 +33,7 @@ Public Class UniversalController
         Nic = 0
         NeniVeZpracovani = 0
         VeZpracovani = 3
+        Zarazen_do_bankovni_prikaz = 3
     End Enum
 
 
@@ -123,6 +124,12 @@ Public Class UniversalController
         Dim v As Object = Hodnota("ID_Kontakt", ID)
         If v Is Nothing OrElse IsDBNull(v) Then Return -1
         Return CInt(v)
+    End Function
+
+    ''' <summary>Mena platby dokladu: cizi mena (ID_Mena_Cizi), bez ni mena dokladu.</summary>
+    Public Shared Function IDMenaCizi(ByVal ID As Integer) As Integer
+        Dim v As Integer = CInt(Val(Hodnota("ID_Mena_Cizi", ID) & ""))
+        Return If(v > 0, v, CInt(Val(Hodnota("ID_Mena", ID) & "")))
     End Function
 
     ''' <summary>Cislo dokladu.</summary>

@@ -102,7 +102,7 @@ Public Class Partner
 
 
     ''' <summary>Bankovni ucet partnera (SYSTEM_Kontakty_CislaUctu).</summary>
-    Public Structure BankovniUcetPartnera
+    Public Class BankovniUcetPartnera
         Public ID As Integer
         Public IDKontakt As Integer
         Public Ucet_Predcisli As String
@@ -113,7 +113,7 @@ Public Class Partner
         Public JeHlavni As Boolean
         Public JeOvereny As Boolean
         Public JeUzamcen As Boolean
-    End Structure
+    End Class
 
     ''' <summary>Ucet partnera podle ID uctu; neznamy ucet ma ID -1.</summary>
     Public Shared Function BankovniUcetInfo(ByVal IDUcet As Integer) As BankovniUcetPartnera

@@ -14,5 +14,10 @@ Public Class MainForm
             Return iMainForm
         End Get
     End Property
+
+    ''' <summary>Kurzor hlavniho okna (bez hlavniho okna nic).</summary>
+    Public Shared Sub SetCursor(ByVal c As System.Windows.Forms.Cursor)
+        If iMainForm IsNot Nothing Then iMainForm.SetCursor(c)
+    End Sub
 End Class
 End Namespace

@@ -6,5 +6,9 @@ Public Enum DocumentType
     NakladoveListDoprava = 800001
     Code_NakladovyListPokladnySkladovy = 800002
     Synaptic_Prevod = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Prevod
+    ' Pokladni doklady (017): prijmove a vydajove.
+    IncomeSaleDoc = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_PokladniPrijmovy
+    IncomeSaleInvoice = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_PokladniPrijmovy
+    D11_9 = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_PokladniVydajovy
 End Enum
 End Namespace

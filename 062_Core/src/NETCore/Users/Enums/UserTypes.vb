@@ -22,6 +22,7 @@ Public Enum UserTypes
     Pokladník = Cashdesk
     ''' <summary>Vsechny osoby, jako All.</summary>
     Users = All
+    Uzivatel = All
     Personal = All
     ''' <summary>Zamestnanci, jako Employee.</summary>
     Zam = Employee

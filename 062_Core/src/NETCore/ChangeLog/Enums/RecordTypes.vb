@@ -1,0 +1,13 @@
+Namespace NETCore.ChangeLog.Enums
+''' <summary>Druh zaznamu v zaznamu zmen (SYSTEM_ChangeLog.RecordType).</summary>
+Public Enum RecordTypes
+    PokladniDoklad = 17
+End Enum
+
+''' <summary>Druh zmeny v zaznamu zmen (SYSTEM_ChangeLog.ChangeType).</summary>
+Public Enum RecordChangeTypes
+    Created = 1
+    Changed = 2
+    Deleted = 3
+End Enum
+End Namespace
