@@ -21,7 +21,7 @@ Public Class BankaTests
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
         Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
         Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
-        Partner = Insert("SYSTEM_Kontakty", "INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu) VALUES (N'Dodavatel Banka', 0)")
+        Partner = Insert("SYSTEM_Kontakty", "INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Vlastnik) VALUES (N'Dodavatel Banka', 0, 1)")
         Insert("SYSTEM_Kontakty_CislaUctu", "INSERT INTO SYSTEM_Kontakty_CislaUctu (KontaktID, CisloUctu_Predcisli, CisloUctu_Text, CisloUctu_KodBanky, ID_Mena, Je_Hlavni) VALUES (" & Partner & ", N'19', N'2000145399', N'0800', 1, 1)")
         Ucet = Insert("GLOBAL_BankovniUcty", "INSERT INTO GLOBAL_BankovniUcty (ID_Provozovna, ID_Stredisko, ID_Mena, Banka_Text, CisloUctu_Text, CisloUctu_KodBanky, Je_Hlavni, Je_Platny) VALUES (1, 1, 1, N'Citibank', N'2501234567', N'2600', 1, 1)")
         Zavazek = Doklad(1, "FP045-1", 1210)
@@ -162,17 +162,45 @@ Public Class BankaTests
     End Sub
 
     <Fact>
-    Public Sub ExportPrikazuCitiBank()
-        ' The order exported in the CitiBank format that 045 writes (ixtavik.CityBank), read back.
-        Dim ID = Prikaz()
+    Public Sub NovyPrikazSPolozkouAExport()
+        ' BANK_PRIKAZY "Nový" through the order interface that MapClasses hands in: the firm's
+        ' account is chosen (FrmVyberUctu), the order opens (FrmPrikaz), an item is added on its
+        ' items list (AddPrikazPolozka: the partner found, his account taken over), and the order
+        ' is exported in the CitiBank format that 045 writes (ixtavik.CityBank).
+        Core.NETCore.Banka.BankovniPrikaz.SetNew(IxleZa.Banka.PCLBankovniPrikazy.GetInterface)
+        Dim Seznam As New IxleZa.Banka.SeznamPrikazu
+        Seznam.Show()
+        Modal(Of IxleZa.Banka.FrmVyberUctu)(Sub() FindAll(Of ToolStrip)(Seznam).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = "Nový").PerformClick(),
+            Sub(d)
+                Dim g = Find(Of Core.IxleZaGrid)(d, "grd")
+                For Each r In g.Rows.Cast(Of UltraGridRow)
+                    r.Selected = CInt(r.Cells("ID").Value) = Ucet
+                Next
+                d.ConfirmDialog()
+            End Sub)
+        Dim ID = CInt(Value("SELECT max(ID) FROM BANKA_Prikazy WHERE ID_Ucet=@ID", Ucet))
+        Made.Insert(0, "DELETE FROM BANKA_Prikazy WHERE ID=" & ID)
+        Made.Insert(0, "DELETE FROM BANKA_Prikazy_Polozky WHERE ID_Prikaz=" & ID)
+        Dim F = Application.OpenForms.OfType(Of IxleZa.Banka.FrmPrikaz).Last
+        Dim Polozky = Find(Of IxleZa.Banka.Synaptic_Banka_Prikazy_Polozky)(F, "Synaptic_Banka_Prikazy_Polozky1")
+        Modal(Of IxleZa.Banka.AddPrikazPolozka)(Sub() Polozky.Add(),
+            Sub(d)
+                Find(Of Ixleza.Partneri.ctlPartner)(d, "AX_Zakaznik1").Hledej("Dodavatel Banka")
+                Find(Of Control)(d, "TxtVariabil").Text = "1045"
+                Find(Of Ixleza.Controls.INumericEditor)(d, "nm_Castka").Value = 1210
+                d.ConfirmDialog()
+            End Sub)
+        Assert.Equal("2000145399", Value("SELECT Cil_Ucet_Cislo FROM BANKA_Prikazy_Polozky WHERE ID_Prikaz=@ID", ID) & "")
+        Assert.Equal(Partner, CInt(Value("SELECT ID_Kontakt FROM BANKA_Prikazy_Polozky WHERE ID_Prikaz=@ID", ID)))
+        Assert.Equal(1, Find(Of UltraGrid)(Polozky, "Grd").Rows.Count)
         Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-" & ID) & IO.Path.DirectorySeparatorChar
         IO.Directory.CreateDirectory(Slozka)
         Try
-            Using f As New IxleZa.Banka.FrmExportPrikazu(ID)
-                f.Show()
-                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(f, "Cbo_Format").SelectedIndex = 1
-                Find(Of Control)(f, "TxtUmisteni").Text = Slozka
-                Find(Of Infragistics.Win.Misc.UltraButton)(f, "BtnOK").PerformClick()
+            Using E As New IxleZa.Banka.FrmExportPrikazu(ID)
+                E.Show()
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(E, "Cbo_Format").SelectedIndex = 1
+                Find(Of Control)(E, "TxtUmisteni").Text = Slozka
+                Find(Of Infragistics.Win.Misc.UltraButton)(E, "BtnOK").PerformClick()
             End Using
             Dim Soubor = IO.Directory.GetFiles(Slozka).Single
             Assert.StartsWith("LCY-91036608-" & Date.Today.ToString("yyyyMMdd"), IO.Path.GetFileName(Soubor))
@@ -247,6 +275,27 @@ Public Class BankaTests
     End Sub
 
     <Fact>
+    Public Sub SeznamVypisu()
+        ' BANK_VYPIS: the statement list shows the imported payment with the partner it was matched to.
+        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-seznam.csv"))
+        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+        Try
+            Call New IxleZa.Banka.Vypis(Soubor, IxleZa.Banka.e_Banky.CitiBank_CZ_csv_ver0).SaveToDB()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Kultura
+            IO.File.Delete(Soubor)
+        End Try
+        Dim f As New IxleZa.Banka.FrmSeznamVypisu
+        f.Show()
+        Dim Grid = Find(Of UltraGrid)(f, "Grd")
+        Dim Platba As Func(Of UltraGridRow) = Function() Grid.Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) r.Cells("RefCisloiBanky").Value & "" = "R0451234")
+        WaitFor(Function() Platba() IsNot Nothing)
+        Assert.Equal("Dodavatel Banka", Platba().Cells("Nazev_Firmy").Value & "")
+        Assert.Equal(-1210.0, CDbl(Platba().Cells("Castka").Value))
+    End Sub
+
+    <Fact>
     Public Sub PlatbaZVypisuUhradiDoklad()
         ' The imported payment opened as a bank document (BankovniDoklad, as MapClasses hands it
         ' 045's interface) and matched to the liability by its number: the liability is paid.
@@ -264,7 +313,7 @@ Public Class BankaTests
             Core.NETCore.Banka.BankovniDoklad.GetInterface.Open(Platba)
             Dim F = Application.OpenForms.OfType(Of IxleZa.Banka.FrmPlatba).Last
             Dim Uhrady = Find(Of Core.Synaptic_Doklady_Uhrady)(F, "Synaptic_Doklady_Uhrady1")
-            WithDialog(Sub() Find(Of Button)(Uhrady, "BtnPridat").PerformClick(),
+            Modal(Of Core.EditorZaznamu)(Sub() Find(Of Button)(Uhrady, "BtnPridat").PerformClick(),
                        Sub(d)
                            Find(Of TextBox)(d, "Cislo_Dokladu").Text = "FP045-1"
                            Find(Of Button)(d, "BtnOK").PerformClick()
@@ -280,16 +329,22 @@ Public Class BankaTests
         End Try
     End Sub
 
-    ''' <summary>Runs Action, which opens the edit dialog modally; Fill gets the open dialog.</summary>
-    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.EditorZaznamu))
+    ''' <summary>
+    ''' Runs Action, which opens a T modally; Fill gets the open dialog. A question that comes up
+    ''' meanwhile is answered Yes, a message is closed.
+    ''' </summary>
+    Private Shared Sub Modal(Of T As Form)(Action As Action, Fill As Action(Of T))
         Dim Done As Boolean = False
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
+                                      Dim Tlacitka = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.Modal AndAlso Not TypeOf x Is T).SelectMany(Function(x) FindAll(Of Button)(x)).ToList
+                                      Dim Ano = If(Tlacitka.FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text = "Yes"), Tlacitka.FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text = "OK"))
+                                      If Ano IsNot Nothing Then Ano.PerformClick() : Return
                                       If Done Then Return
-                                      Dim Dlg = Application.OpenForms.OfType(Of Core.EditorZaznamu).LastOrDefault()
+                                      Dim Dlg = Application.OpenForms.OfType(Of T).LastOrDefault()
                                       If Dlg Is Nothing OrElse Not Dlg.Visible Then Return
                                       Done = True
-                                      Fill(Dlg)
+                                      Dlg.BeginInvoke(New MethodInvoker(Sub() Fill(Dlg)))
                                   End Sub
             Tick.Start()
             Action()
