@@ -224,4 +224,54 @@ Public Class PokladnaTests
         Assert.Equal(1, CInt(Value("SELECT count(*) FROM DOKLADY_PrijmoveDoklady WHERE ID_Druh=9 AND ID_Uzivatel=1 AND year(Datum)=@ID", Rok)))
         Assert.Equal(380.0, CDbl(Value("SELECT Castka FROM DOKLADY_PrijmoveDoklady WHERE ID_Druh=9 AND ID_Uzivatel=1 AND year(Datum)=@ID", Rok)))
     End Sub
+
+    ''' <summary>Fills the open voucher dialog F: the partner found on its partner control, purpose and amount; OK saves it.</summary>
+    Private Shared Sub Vyplnit(F As Form, Ucel As String, Castka As Double)
+        Find(Of RadioButton)(F, "OptVazbaAdrKarta").Checked = True
+        Find(Of Ixleza.Partneri.ctlPartner)(F, "AX_Zakaznik1").Hledej("Partner Pokladna")
+        Find(Of Control)(F, "Cbo_Ucel").Text = Ucel
+        Find(Of Ixleza.Controls.INumericEditor)(F, "nm_Castka").Value = Castka
+        Find(Of Infragistics.Win.Misc.UltraButton)(F, "BtnOK").PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub NovePrijmovyAVydajovyDoklad_JsouVPokladniKnize()
+        ' PRIJMOVE_DOKLADY "Přijem" and VYDAJOVE_DOKLADY "Výdaj", through the voucher interface that
+        ' MapClasses hands in, opened inside the main window (the user's setting): each voucher is
+        ' written for the partner found on its dialog and shows in the cash book.
+        Core.NETCore.Pokladna.PokladniDoklad.SetNew(PCLPokladniDoklady.GetInterface)
+        Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Vlastnik) VALUES (N'Partner Pokladna', 0, 1); SELECT SCOPE_IDENTITY()"))
+        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        ' The language the start sets after login (the dialogs' texts are looked up in it).
+        Dim Jazyk = Ixleza.Controls.TSaver.ActiveLanguage
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        Try
+            Using Seznam = Open(New FrmSeznam_PrijmoveDoklady)
+                Tool(Seznam, "Přijem").PerformClick()
+                Vyplnit(Application.OpenForms.OfType(Of Add_PrijmovyDoklad).Last, "Tržba 017", 150)
+            End Using
+            Using Seznam = Open(New FrmSeznam_VydajoveDoklady)
+                Tool(Seznam, "Výdaj").PerformClick()
+                Vyplnit(Application.OpenForms.OfType(Of Add_VydajovyDoklad).Last, "Nákup 017", 40)
+            End Using
+            For Each Ucel In {"Tržba 017", "Nákup 017"}
+                Dim ID = Value("SELECT ID FROM DOKLADY_PrijmoveDoklady WHERE Ucel=N'" & Ucel & "' AND ID_Kontakt=@ID", Partner)
+                Assert.NotNull(ID)
+                Vouchers.Add(CInt(ID))
+            Next
+            Assert.Equal(1, CInt(Value("SELECT ID_Druh FROM DOKLADY_PrijmoveDoklady WHERE Ucel=N'Tržba 017'")))
+            Assert.Equal(2, CInt(Value("SELECT ID_Druh FROM DOKLADY_PrijmoveDoklady WHERE Ucel=N'Nákup 017'")))
+            Using F = Open(New FrmPokladniKniha)
+                Dim Seznam = Ucely(Find(Of UltraGrid)(F, "Grd"))
+                Assert.Contains("Tržba 017", Seznam)
+                Assert.Contains("Nákup 017", Seznam)
+            End Using
+        Finally
+            Ixleza.Controls.TSaver.ActiveLanguage = Jazyk
+            Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+        End Try
+    End Sub
 End Class
