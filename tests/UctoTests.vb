@@ -309,4 +309,21 @@ Public Class UctoTests
             Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub UCTO_HLAVNIKNIHA_TheLedgerShowsTheYearsTurnoverOfTheEnteredEntries()
+        Using F = Open(New FrmDenikUcetnichOperaci)
+            WithDialog(Sub() ClickTool(F, "Nová"), Zapis(Now.Date, "311901", "604901", 1500D, "Faktura kniha"))
+        End Using
+        Using F = Open(New FrmHlavniUcetniKniha)
+            ' NButton is a label: a click is its OnClick.
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(F, "btnNacist"), {EventArgs.Empty})
+            Application.DoEvents()
+            Dim Ucty = Rows(Find(Of UltraGrid)(F, "Grd")).Where(Function(r) r.IsDataRow).ToDictionary(Function(r) Trim(r.Cells("Ucet").Value & ""))
+            Assert.Equal(1500D, CDec(Ucty("311901").Cells("ObratRokMD").Value))
+            Assert.Equal(1500D, CDec(Ucty("311901").Cells("ObratZustatek").Value))
+            Assert.Equal(1500D, CDec(Ucty("604901").Cells("ObratRokDL").Value))
+            Assert.Equal("Tržby test", Ucty("604901").Cells("NazevUctu").Value & "")
+        End Using
+    End Sub
 End Class

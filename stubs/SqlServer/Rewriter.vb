@@ -229,6 +229,12 @@ Public Class Rewriter
             ElseIf t.Is_("CONSTRAINT", "COLLATE") Then
                 k += 1
             ElseIf t.Is_("ROWGUIDCOL", "SPARSE", "CLUSTERED", "NONCLUSTERED", "FILESTREAM") Then
+            ElseIf t.Is_("PRIMARY", "UNIQUE") AndAlso Tok(k + 1 + If(Tok(k + 1).Is_("KEY"), 1, 0) + If(Tok(k + 1 + If(Tok(k + 1).Is_("KEY"), 1, 0)).Is_("CLUSTERED", "NONCLUSTERED"), 1, 0)).Text = "(" Then
+                ' UNIQUE NONCLUSTERED (col) written on a column: PostgreSQL takes the list as a table constraint
+                Dim o = k + 1
+                While Tok(o).Text <> "(" : o += 1 : End While
+                sb.Append(", " & If(t.Is_("PRIMARY"), "primary key ", "unique ") & Range(o, Match(o) + 1))
+                k = Match(o)
             ElseIf t.Is_("REFERENCES", "CHECK") Then
                 sb.Append(" " & Range(k, b)) : Exit While
             Else
