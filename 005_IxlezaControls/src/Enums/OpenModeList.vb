@@ -33,5 +33,8 @@ Namespace Enums
         CheckAccess = _Edit
         EditOpenMode = _Edit
         ReadOnlyMode = 3
+        oclAdd = _New
+        oclEdit = _Edit
+        Editace = _Edit
     End Enum
 End Namespace

@@ -15,5 +15,7 @@ Public Enum RecordTypes
     Vydej = 4
     Vydejka = 4
     VydejkaPolozka = 5
+    ''' <summary>Pokladni doklad (SYSTEM_ChangeLog.RecordType 17).</summary>
+    PokladniDoklad = 17
 End Enum
 End Namespace

@@ -34,6 +34,7 @@ Public Class UniversalController
         Nic = 0
         NeniVeZpracovani = 0
         VeZpracovani = 3
+        Zarazen_do_bankovni_prikaz = 3
     End Enum
 
 

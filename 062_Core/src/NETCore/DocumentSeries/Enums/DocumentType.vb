@@ -27,5 +27,9 @@ Public Enum DocumentType
     MajetekFirma = Majetek
     ObchodniPripad = Core.[Shared].DocumentSeries.Enums.DocumentType.ObchodniPripad
     Pripad = ObchodniPripad
+    ' Pokladni doklady (017): prijmove a vydajove.
+    IncomeSaleDoc = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_PokladniPrijmovy
+    IncomeSaleInvoice = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_PokladniPrijmovy
+    D11_9 = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_PokladniVydajovy
 End Enum
 End Namespace

@@ -24,6 +24,7 @@ Public Enum UserTypes
     Pokladník = Cashdesk
     ''' <summary>Vsechny osoby, jako All.</summary>
     Users = All
+    Uzivatel = All
     Personal = All
     ''' <summary>Zamestnanci, jako Employee.</summary>
     Zam = Employee
