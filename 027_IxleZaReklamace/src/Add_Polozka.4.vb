@@ -10,7 +10,7 @@ Imports Core.NETCore.ZpetneListy.Enums
 Imports Core.NETCore.ZpetneListy
 
 Partial Public Class Add_Polozka
-    Implements IForm
+    Inherits IForm
 
 #Region " Functions + sub "
 

@@ -4,13 +4,13 @@ Imports IxleZa.Windows
 Imports IxleZa.Windows.Forms
 Imports IxleZa.Windows.Ciselniky
 Imports System.Math
-Imports IxleZa.Core
-Imports IxleZa.Core.CoreOld
-Imports IxleZa.Core.CoreOld.enums
+Imports Core
+Imports Core.CoreOld
+Imports Core.CoreOld.enums
 Imports System.Data.SqlTypes
-Imports IxleZa.Core.dbUtils
-Imports IxleZa.Core.CoreOld.structures
-Imports IxleZa.Core.STextensions
+Imports Core.dbUtils
+Imports Core.CoreOld.structures
+Imports Core.STextensions
 Imports Ixleza.Controls.UI
 
 Partial Public Class Add_Polozka
@@ -352,7 +352,7 @@ Partial Public Class Add_Polozka
         End If
         ' The session is built for the target warehouse, so the document is created against that
         ' warehouse rather than the user's own.
-        Dim lSession = New IxleZa.Core.CurrentConnection.CurrentSessionInfo(CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko, lIDSklad)
+        Dim lSession = New Core.CurrentConnection.CurrentSessionInfo(CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko, lIDSklad)
         lIDVydejka = NETCore.Warehouse.Vydejka.Create(lSession, Me.iIDKontakt, Me.iIDPrijemce, NETCore.Warehouse.Enums.DruhVydeje.ZapisReklamovaneVeci, lIDSklad, False, -1, New NETCore.Warehouse.Vydejka.CreateOptions())
         ' The item is linked to the issue only if one was created. A failed create leaves the item
         ' unlocked after LoadStockState.
@@ -385,7 +385,7 @@ Partial Public Class Add_Polozka
         lCasti.Castka_NakupMJ = nmCenaOdkup.Value
         lCasti.Castka_ProdejMJ = nmCenaOdkup.Value
         lCasti.Castka_ProdejMJ_PoSleve = nmCenaOdkup.Value
-        Dim lSession = New IxleZa.Core.CurrentConnection.CurrentSessionInfo(CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko, lIDSklad)
+        Dim lSession = New Core.CurrentConnection.CurrentSessionInfo(CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko, lIDSklad)
 
         ' The receipt is a received invoice from the customer. Its number is "ODKUP_" plus the
         ' current date as day_month_two-digit-year, so several buybacks on one day share the same

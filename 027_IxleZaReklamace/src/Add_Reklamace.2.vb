@@ -166,4 +166,100 @@ Partial Public Class Add_Reklamace
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Saves the form into the REKLAMACE row iIDReklamace, the same columns Nacist reads. A new
+    ''' complaint first gets its final number, centre, user and receipt date; after a successful
+    ''' save it is no longer new, so cancelling no longer deletes it.
+    ''' </summary>
+    Private Sub Ulozit()
+        Dim cmd As New SqlClient.SqlCommand
+        cmd.Connection = Core.NETCore.Database.Connection
+        Try
+            If AddNewMode Then
+                LblCislo.Text = Core.NETCore.DocumentSeries.Series.GetFinalSeries(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.DocumentSeries.Enums.DocumentType.Reklamace).Number
+                Me.Text = "Reklamace č." & LblCislo.Text
+                cmd.CommandText = "UPDATE REKLAMACE SET Cislo=@Cislo, ID_Stredisko=@ID_Stredisko, ID_Uzivatel=@ID_Uzivatel, DT_Prijeti=getdate() WHERE ID=@ID"
+                cmd.Parameters.AddWithValue("@Cislo", LblCislo.Text)
+                cmd.Parameters.AddWithValue("@ID_Stredisko", Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko)
+                cmd.Parameters.AddWithValue("@ID_Uzivatel", Core.CurrentConnection.mdCurrent.User.ID)
+                cmd.Parameters.AddWithValue("@ID", iIDReklamace)
+                cmd.ExecuteNonQuery()
+                cmd.Parameters.Clear()
+            End If
+            ' Codes as Nacist reads them: assessment 1 to 4, resolution 1 to 5 (0 none), supplier
+            ' assessment 1 accepted, 2 rejected (0 none).
+            Dim Posouzeni As Integer = If(Opt_Hod_Uznana.Checked, 1, If(Opt_Hod_Neuznana.Checked, 2, If(Opt_Hod_Uznananakulanc.Checked, 3, If(Opt_Hod_PockatNaDodavatele.Checked, 4, 0))))
+            Dim Reseni As Integer = If(Opt_Res_Dobropis.Checked, 1, If(Opt_Res_Oprava.Checked, 2, If(Opt_Res_Vymena.Checked, 3, If(Opt_Res_Zaslzpet.Checked, 4, If(Opt_Res_Storno.Checked, 5, 0)))))
+            Dim DODPosouzeni As Integer = If(optDOD_Uznano.Checked, 1, If(optDOD_Neuznano.Checked, 2, 0))
+            cmd.CommandText = "UPDATE REKLAMACE SET ID_Kontakt=@ID_Kontakt, ID_Produkt=@ID_Produkt, ID_Polozka_Doklad=@ID_Polozka_Doklad, ID_SkladKarta=@ID_SkladKarta, ID_Doklad=@ID_Doklad, " &
+                              "Mnozstvi=@Mnozstvi, ID_PopisZavady=@ID_PopisZavady, ID_DuvodNeuznani=@ID_DuvodNeuznani, ID_DuvodKulance=@ID_DuvodKulance, PopisZavady=@PopisZavady, Poznamka=@Poznamka, " &
+                              "DT_Posouzeni=@DT_Posouzeni, CH_Posouzeno=@CH_Posouzeno, ID_Posouzeni=@ID_Posouzeni, Kulance_Spoluucast=@Kulance_Spoluucast, CISLO_Oem=@CISLO_Oem, " &
+                              "CISLO_Vyrobni=@CISLO_Vyrobni, CISLO_Prepravni=@CISLO_Prepravni, ID_Reseni=@ID_Reseni, RS_Dobropis_ID=@RS_Dobropis_ID, ZAK_Vyreseno=@ZAK_Vyreseno, " &
+                              "ZAK_VyresenoDatum=@ZAK_VyresenoDatum, DOD_OdeslaniSoupisu=@DOD_OdeslaniSoupisu, DOD_OdeslaniSoupisuDatum=@DOD_OdeslaniSoupisuDatum, " &
+                              "DOD_OdeslaniZbozi=@DOD_OdeslaniZbozi, DOD_OdeslaniZboziDatum=@DOD_OdeslaniZboziDatum, DOD_Posouzeni=@DOD_Posouzeni, DOD_PosouzeniDatum=@DOD_PosouzeniDatum, " &
+                              "DOD_PrijetiZbozi=@DOD_PrijetiZbozi, DOD_PrijetiZboziDatum=@DOD_PrijetiZboziDatum, DOD_IDPosouzeni=@DOD_IDPosouzeni, DOD_IDDuvodNeuznani=@DOD_IDDuvodNeuznani, " &
+                              "DOD_OdeslaniSoupisuIDZpusob=@DOD_OdeslaniSoupisuIDZpusob, DOD_OdeslaniZboziIDDoprava=@DOD_OdeslaniZboziIDDoprava, DOD_IDDobropis=@DOD_IDDobropis, " &
+                              "DOD_Likvidace=@DOD_Likvidace, DOD_LikvidaceDatum=@DOD_LikvidaceDatum, DOD_Vyreseno=@DOD_Vyreseno, DOD_VyresenoDatum=@DOD_VyresenoDatum WHERE ID=@ID"
+            With cmd.Parameters
+                .AddWithValue("@ID_Kontakt", AX_Zakaznik1.IDKontakt)
+                .AddWithValue("@ID_Produkt", CtlProductGroup1.IDPodprodukt)
+                .AddWithValue("@ID_Polozka_Doklad", iIDPolozka)
+                .AddWithValue("@ID_SkladKarta", iIDSkladovaKarta)
+                .AddWithValue("@ID_Doklad", AX_Doklad1.IDDoklad)
+                .AddWithValue("@Mnozstvi", Core.NETCore.Database.cSysnum(nm_Mnozstvi.Value & ""))
+                .AddWithValue("@ID_PopisZavady", Vybrano(CboPopisZavady))
+                .AddWithValue("@ID_DuvodNeuznani", Vybrano(CboDuvodNeuznani))
+                .AddWithValue("@ID_DuvodKulance", Vybrano(CboDuvodKulanc))
+                .AddWithValue("@PopisZavady", TxtPopisZavady.Text)
+                .AddWithValue("@Poznamka", TxtPoznamka.Text)
+                .AddWithValue("@DT_Posouzeni", Datum(DT_Posouzeni.Value))
+                .AddWithValue("@CH_Posouzeno", If(ChkPosouzeno.Checked, 1, 0))
+                .AddWithValue("@ID_Posouzeni", Posouzeni)
+                .AddWithValue("@Kulance_Spoluucast", Core.NETCore.Database.cSysnum(nm_Spoluucast.Value & ""))
+                .AddWithValue("@CISLO_Oem", Txt_CisloOem.Text)
+                .AddWithValue("@CISLO_Vyrobni", Tyt_CisloVyrobni.Text)
+                .AddWithValue("@CISLO_Prepravni", Txt_CisloPrepravni.Text)
+                .AddWithValue("@ID_Reseni", Reseni)
+                .AddWithValue("@RS_Dobropis_ID", ctlDobropisZakaznik.IDDoklad)
+                .AddWithValue("@ZAK_Vyreseno", If(chkVyresenoZakaznik.Checked, 1, 0))
+                .AddWithValue("@ZAK_VyresenoDatum", Datum(dtVyresenoZakaznik.Value))
+                .AddWithValue("@DOD_OdeslaniSoupisu", If(chkDOD_OdeslaniSoupisu.Checked, 1, 0))
+                .AddWithValue("@DOD_OdeslaniSoupisuDatum", Datum(dtDOD_OdeslaniSoupisu.Value))
+                .AddWithValue("@DOD_OdeslaniZbozi", If(chkDOD_OdeslaniZbozi.Checked, 1, 0))
+                .AddWithValue("@DOD_OdeslaniZboziDatum", Datum(dtDOD_OdeslaniZbozi.Value))
+                .AddWithValue("@DOD_Posouzeni", If(chkDOD_Posouzeni.Checked, 1, 0))
+                .AddWithValue("@DOD_PosouzeniDatum", Datum(dtDOD_Posouzeni.Value))
+                .AddWithValue("@DOD_PrijetiZbozi", If(chkDOD_VraceniZbozi.Checked, 1, 0))
+                .AddWithValue("@DOD_PrijetiZboziDatum", Datum(dtDOD_VraceniZbozi.Value))
+                .AddWithValue("@DOD_IDPosouzeni", DODPosouzeni)
+                .AddWithValue("@DOD_IDDuvodNeuznani", Vybrano(cboDOD_IDDuvodNeuznani))
+                .AddWithValue("@DOD_OdeslaniSoupisuIDZpusob", Vybrano(cboDOD_IDOdeslaniSoupis))
+                .AddWithValue("@DOD_OdeslaniZboziIDDoprava", Vybrano(cboDOD_IDOdeslaniZbozi))
+                .AddWithValue("@DOD_IDDobropis", AX_Doklad3.IDDoklad)
+                .AddWithValue("@DOD_Likvidace", If(chkDOD_Likvidace.Checked, 1, 0))
+                .AddWithValue("@DOD_LikvidaceDatum", Datum(dtDOD_Likvidace.Value))
+                .AddWithValue("@DOD_Vyreseno", If(chkVyresenoDodavatel.Checked, 1, 0))
+                .AddWithValue("@DOD_VyresenoDatum", Datum(dtVyresenoDodavatel.Value))
+                .AddWithValue("@ID", iIDReklamace)
+            End With
+            cmd.ExecuteNonQuery()
+            AddNewMode = False
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            Core.NETCore.Database.Close(cmd)
+        End Try
+    End Sub
+
+    ''' <summary>The chosen code-list item's ID, -1 when none is chosen.</summary>
+    Private Shared Function Vybrano(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor) As Object
+        If Cbo.SelectedItem Is Nothing OrElse Cbo.SelectedItem.DataValue Is Nothing Then Return -1
+        Return Cbo.SelectedItem.DataValue
+    End Function
+
+    ''' <summary>A calendar value as a date, or NULL when the calendar holds none.</summary>
+    Private Shared Function Datum(ByVal Value As Object) As Object
+        If TypeOf Value Is Date Then Return Value
+        Return DBNull.Value
+    End Function
 End Class

@@ -12,15 +12,6 @@ Imports Ixleza.Modules.Ciselniky.ZaobChovatel
 
 Partial Public Class Add_Reklamace : Inherits Ixleza.Controls.IForm
 
-    Public Structure StavReklamace
-        Public IDUzivatel As Integer
-        Public Clr1 As Integer
-        Public Clr2 As Integer
-        Public Termin As Integer
-        Public IDStav As enums_StavReklamace
-
-    End Structure
-
     Public Enum enums_StavReklamace
         Prijeti = 1
         Posouzeni
@@ -50,7 +41,7 @@ Partial Public Class Add_Reklamace : Inherits Ixleza.Controls.IForm
         Try
             ' Only a positive issue-document ID counts as received into stock. Zero or a negative
             ' value leaves the complaint editable.
-            Dim idVydejka As Integer = Reklamace.IDVydejky(iIDReklamace)
+            Dim idVydejka As Integer = Core.NETCore.Reklamace.Reklamace.IDVydejky(iIDReklamace)
             If idVydejka > 0 Then
                 IsOnStock = True
 

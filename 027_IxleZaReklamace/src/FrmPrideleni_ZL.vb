@@ -1,5 +1,5 @@
 Imports Infragistics.Win.UltraWinToolbars
-Imports IxleZa.Core.NETCore
+Imports Core.NETCore
 
 Public Class FrmPrideleni_ZL
 

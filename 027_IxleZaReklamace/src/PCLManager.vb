@@ -4,7 +4,6 @@ Imports Infragistics.Win.UltraWinToolbars
 Imports Infragistics.Win.UltraWinGrid
 Imports Core.NETCore
 Imports Core.Brands
-Imports Core.Shared
 Imports Core.NETCore.Reklamace
 Imports Core.NETCore.UI
 Imports Core.NETCore.ZpetneListy
@@ -26,7 +25,7 @@ Public Class PCLReklamace
     End Property
 
     Public Function Add() As Integer Implements IxlezaInterface_Reklamace.Add
-        Dim ID_Kontakt As Integer = Partneri.Partner.GetNew.List
+        Dim ID_Kontakt As Integer = Core.NETCore.Partneri.Partner.GetNew.List
         ' A partner ID of zero or less skips the insert, and no window opens.
         If ID_Kontakt > 0 Then
             Dim ID As Integer = Database.NewID("REKLAMACE")
@@ -95,7 +94,7 @@ Public Class PCLZpetneListy
     End Property
 
     Public Function Add() As Integer Implements IxlezaInterface_ZpetnyList.Add
-        Dim ID_Kontakt As Integer = Partneri.Partner.GetNew.List
+        Dim ID_Kontakt As Integer = Core.NETCore.Partneri.Partner.GetNew.List
         If ID_Kontakt > 0 Then
             Dim ID As Integer = Database.NewID("VRACENKY")
             Dim cmd As New SqlClient.SqlCommand

@@ -76,7 +76,7 @@ Public Class Res_Dobropis
 
     Private Sub Btn_Vybrat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Vybrat.Click
         Dim ID_Doklad As Integer
-        ID_Doklad = UI.ListItem(i_ID_Kontakt, Seznam_Doklady.FiltrKontaktu.HledanyTypKotaktu, False, True, False, False, False, False, Now, Now, Vydane.Enums.StavUhrady.Vse, GrmGetDoklady.ZobrazeniDodacichListu.Vse)
+        ID_Doklad = Doklady.UI.ListItem(i_ID_Kontakt, Seznam_Doklady.FiltrKontaktu.HledanyTypKotaktu, False, True, False, False, False, False, Now, Now, Vydane.Enums.StavUhrady.Vse, GrmGetDoklady.ZobrazeniDodacichListu.Vse)
         ' -1 from the picker means nothing was chosen, so the stored link stays as it was.
         If (ID_Doklad <> -1) Then
             Dim sql_UlozitDobropis As SqlCommand = New SqlCommand("UPDATE REKLAMACE SET RS_Dobropis_ID=" & ID_Doklad & " where ID=@ID", Database.Connection)

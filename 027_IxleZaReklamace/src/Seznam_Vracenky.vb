@@ -1,6 +1,6 @@
 Imports Core.NETCore
 Public Class Seznam_Vracenky
-    Implements Ixleza.Controls.IForm
+    Inherits Ixleza.Controls.IForm
 
     Public Sub New()
         MyBase.New()

@@ -23,13 +23,13 @@ Public Class frmDod_SetPosouzeni
     Private Sub BtnCisDuvodNeuznaniDodavatel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCisDuvodNeuznaniDodavatel.Click
         ' -1 is passed to the code list when no reason is currently selected.
         Dim LastIDDuvod As Integer = -1 ' ID předchozího důvodu
-        Dim CntrData As Ixleza.Core.CoreOld.structure_CntrResponse
+        Dim CntrData As Core.CoreOld.structure_CntrResponse
 
         If Not Me.cboDOD_IDDuvodNeuznani.SelectedItem.DataValue Is Nothing Then LastIDDuvod = Me.cboDOD_IDDuvodNeuznani.SelectedItem.DataValue   ' Pokud lze hodnotu načíst, načti ji
 
 
         CntrData = Core.Ciselniky.Ciselnik.GetCiselnik( _
-                       CoreOld.enums_CntrType.DuvodReklamace_Dod, _
+                       Core.CoreOld.enums_CntrType.DuvodReklamace_Dod, _
                        LastIDDuvod, Nothing, "" _
                    )
 

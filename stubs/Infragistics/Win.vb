@@ -872,6 +872,8 @@ Namespace Infragistics.Win
     End Interface
 
     Public Class UIElementDrawParams
+        ''' <summary>The Office 2007 check box glyphs (a check editor's GlyphInfo); drawn as Windows Forms draws them.</summary>
+        Public Shared ReadOnly Property Office2007CheckBoxGlyphInfo As Object = New Object
         Public Property Element As UIElement
         Public Property Graphics As Graphics
         Public Property AppearanceData As AppearanceData

@@ -49,6 +49,22 @@ Public Class [Global]
                 End Try
             End Get
         End Property
+
+        ''' <summary>
+        ''' Opravny doklad (dobropis) jen k vyfakturovanym polozkam (SET_ID 100045010; chybejici
+        ''' radek = ne).
+        ''' </summary>
+        Public ReadOnly Property BlockCorrectionWithNonInvoicedItems As Boolean
+            Get
+                Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+                Try
+                    Cmd.Parameters.AddWithValue("@ID", 100045010)
+                    Return Val(Cmd.ExecuteScalar & "") <> 0
+                Finally
+                    NETCore.Database.Close(Cmd)
+                End Try
+            End Get
+        End Property
     End Class
 End Class
 End Namespace

@@ -11,6 +11,12 @@ Public Class AX_Doklad
         [Double] = 3
         ' Jmeno, ktere uklada navrhar 046 (Karta_CRM).
         BSP = Standard
+        ' Jmena, ktera uklada navrhar 027.
+        None = Standard
+        SmallSelf = Standard
+        Med = Standard
+        Doklad = Standard
+        Rekodilac = Standard
     End Enum
 
     Friend WithEvents LblDoklad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

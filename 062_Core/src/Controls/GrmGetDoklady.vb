@@ -7,5 +7,6 @@ Public Class GrmGetDoklady
         CelyDoklad = 0
         Pouze_zvolene_typy = 1
         NeZobrazovat = 2
+        Vsechny = Vse
     End Enum
 End Class

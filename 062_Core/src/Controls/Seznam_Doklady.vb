@@ -8,6 +8,8 @@ Public Class Seznam_Doklady
     Public Enum FiltrKontaktu
         Vse = -1
         PouzeTahleFirma = 1
+        ''' <summary>Hledany typ kontaktu (027 Res_Dobropis): doklady tohoto kontaktu.</summary>
+        HledanyTypKotaktu = PouzeTahleFirma
     End Enum
 
     Public WithEvents Grd As New Core.IxleZaGrid With {.Dock = DockStyle.Fill}

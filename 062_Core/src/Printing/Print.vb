@@ -122,5 +122,18 @@ Public Module Print
     End Function
 #End Region
 
+
+    ''' <summary>
+    ''' Vyexportuje tiskopis DocID pro zaznam ID do souboru v docasne slozce a vrati jeho cestu
+    ''' (vyber zaznamu jako PrintDialog: ID prvni tabulky sestavy).
+    ''' </summary>
+    Public Function CreatePDF(ByVal DocID As Integer, ByVal ID As Integer, ByVal Qry2 As String, ByVal Qry3 As String, ByVal Qry4 As String, ByVal Qry5 As String, ByVal Type As QryType, ByVal DocName As String) As String
+        Dim Report = IO.GetReport(DocID)
+        Dim Tabulka As String = Report.Database.Tables.Select(Function(t) t.Name).FirstOrDefault
+        Report.RecordSelectionFormula = "{" & Tabulka & ".ID}=" & ID
+        Dim Soubor As String = System.IO.Path.Combine(System.IO.Path.GetTempPath, DocName & ".pdf")
+        Report.ExportToDisk(Soubor)
+        Return Soubor
+    End Function
 End Module
 End Namespace

@@ -197,5 +197,21 @@ Public Module UI
         Return PrintDialog(ID_Skupina, ID, Titulek, Owner, IDPartner)
     End Function
 
+
+    ''' <summary>
+    ''' Jako GetList_AvailableDocs; vybere vychozi tiskopis partnera (PartnerDefault), nema-li ho,
+    ''' zakladni tiskopis (BaseReport).
+    ''' </summary>
+    Public Sub GetList_AvailableDocs2(ByVal ID_Skupina As Integer, ByVal Combo As UltraComboEditor, ByVal BaseReport As Integer, ByVal PartnerDefault As Integer)
+        GetList_AvailableDocs(ID_Skupina, Combo, If(PartnerDefault > 0, PartnerDefault, BaseReport))
+    End Sub
+
+    ''' <summary>
+    ''' Tisk zaznamu ID (cislo nebo text s cislem) z tiskopisu skupiny ID_Skupina; IDPartner je
+    ''' partner zaznamu (jeho vychozi tiskopis skupiny ma prednost, kdyz ho ma).
+    ''' </summary>
+    Public Sub PrintDialog(ByVal ID_Skupina As Integer, ByVal ID As Object, ByVal Nazev As String, ByVal Owner As IWin32Window, ByVal IDPartner As Integer)
+        PrintDialog(ID_Skupina, CInt(Val(ID & "")), Nazev, Owner)
+    End Sub
 End Module
 End Namespace

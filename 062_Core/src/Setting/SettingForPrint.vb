@@ -46,5 +46,36 @@ Public Class SettingForPrint
         End Get
     End Property
 
+
+    Private Shared Function GlobalniHodnota(ByVal ID As Integer) As String
+        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", Global.Core.NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@ID", ID)
+            Return Cmd.ExecuteScalar & ""
+        Finally
+            Global.Core.NETCore.Database.Close(Cmd)
+        End Try
+    End Function
+
+    ''' <summary>Doklady se smi posilat e-mailem (SET_ID 100018001; chybejici radek = ne).</summary>
+    Public Shared ReadOnly Property AllowSendDocumentsViaEmail As Boolean
+        Get
+            Return Val(GlobalniHodnota(100018001)) <> 0
+        End Get
+    End Property
+
+    ''' <summary>Predmet e-mailu s tiskopisem skupiny Skupina (SET_ID 100018100 + skupina).</summary>
+    Public Shared ReadOnly Property Subject(ByVal Skupina As Integer) As String
+        Get
+            Return GlobalniHodnota(100018100 + Skupina)
+        End Get
+    End Property
+
+    ''' <summary>Text e-mailu s tiskopisem skupiny Skupina (SET_ID 100018200 + skupina).</summary>
+    Public Shared ReadOnly Property EmailBody(ByVal Skupina As Integer) As String
+        Get
+            Return GlobalniHodnota(100018200 + Skupina)
+        End Get
+    End Property
 End Class
 End Namespace

@@ -138,5 +138,83 @@ Public Class UniversalController
         End Using
     End Function
 
+
+    ''' <summary>Historie polozky dokladu IDPolozka: okno s doklady, na nichz se polozka produktu objevila.</summary>
+    Public Shared Sub ShowItemHistoryInfo(ByVal IDPolozka As Integer)
+        Dim t As New DataTable
+        Dim cm As New SqlCommand("SELECT D.Cislo_Dokladu, D.Datum, P.Mnozstvi_Vydej, P.Mnozstvi_Prijem, P.Cena_MJ_PoSleve FROM DOKLADY_Polozky P LEFT JOIN DOKLADY D ON D.ID=P.ID_Doklad " &
+                                 "WHERE P.ID_Produkt=(SELECT ID_Produkt FROM DOKLADY_Polozky WHERE ID=@ID) ORDER BY D.Datum DESC", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDPolozka)
+            t.Load(cm.ExecuteReader)
+        Finally
+            Database.Close(cm)
+        End Try
+        Using F As New Form With {.Text = "Historie položky", .Width = 600, .Height = 400, .StartPosition = FormStartPosition.CenterParent}
+            F.Controls.Add(New DataGridView With {.Dock = DockStyle.Fill, .DataSource = t, .ReadOnly = True})
+            F.ShowDialog()
+        End Using
+    End Sub
+
+    Private Shared Function Sloupec(ByVal Nazev As String, ByVal ID As Integer) As String
+        Dim cm As New SqlCommand("SELECT " & Nazev & " FROM DOKLADY WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar & ""
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Private Shared Sub NastavSloupec(ByVal Nazev As String, ByVal ID As Integer, ByVal Hodnota As String)
+        Dim cm As New SqlCommand("UPDATE DOKLADY SET " & Nazev & "=@Hodnota WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Hodnota", Hodnota & "")
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>Obsah dokladu (DOKLADY.Obsah); s Prepocitat se cte z nazvu jeho polozek.</summary>
+    Public Shared Property Obsah(ByVal ID As Integer, ByVal Prepocitat As Boolean) As String
+        Get
+            If Not Prepocitat Then Return Sloupec("Obsah", ID)
+            Dim cm As New SqlCommand("SELECT P.Nazev_Polozky FROM DOKLADY_Polozky DP JOIN SKLAD_Produkty P ON P.ID=DP.ID_Produkt WHERE DP.ID_Doklad=@ID ORDER BY DP.ID", Database.Connection)
+            Dim Nazvy As New List(Of String)
+            Dim rd As SqlDataReader = Nothing
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                rd = cm.ExecuteReader
+                While rd.Read
+                    Nazvy.Add(Trim(rd(0) & ""))
+                End While
+            Finally
+                Database.Close(rd, cm)
+            End Try
+            Return String.Join(", ", Nazvy)
+        End Get
+        Set(ByVal value As String)
+            NastavSloupec("Obsah", ID, value)
+        End Set
+    End Property
+
+    ''' <summary>Stav obsahu dokladu (DOKLADY.StavObsahu): s Prepocitat "naskladneno", kdyz jsou vsechny polozky na prijemce/vydejce.</summary>
+    Public Shared Property StavObsahu(ByVal ID As Integer, ByVal Prepocitat As Boolean) As String
+        Get
+            If Not Prepocitat Then Return Sloupec("StavObsahu", ID)
+            Dim cm As New SqlCommand("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                Return If(CInt(cm.ExecuteScalar) = 0, "naskladněno", "nenaskladněno")
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+        Set(ByVal value As String)
+            NastavSloupec("StavObsahu", ID, value)
+        End Set
+    End Property
 End Class
 End Namespace

@@ -733,6 +733,8 @@ Public Class Partner
         Dobropisy = 3
         Vydejky = 4
         OrdersToSupplier = 5
+        ''' <summary>Nakup: soupisy vracenych polozek dodavateli (027).</summary>
+        Purchase = 6
     End Enum
 
     Public Shared Property DefaultPrintReportForGroup(ByVal ID As Integer, ByVal Group As DefaultReportGroup) As Integer

@@ -30,5 +30,40 @@ Public Class Stredisko
             Database.Close(rd, cm)
         End Try
     End Function
+
+    ''' <summary>Sklad, na ktery stredisko prijima reklamovane zbozi (PROVOZOVNY_CIS_Strediska.ID_SkladReklamace); -1 zadny.</summary>
+    Public Shared Function IDSkladReklamace(ByVal IDStredisko As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT isnull(ID_SkladReklamace,-1) FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDStredisko)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Sklad vraceneho zbozi strediska (ID_SkladVraceneZbozi); -1 zadny.</summary>
+    Public Shared Function IDSkladVraceneZbozi(ByVal IDStredisko As Integer) As Integer
+        Return SkladStrediska("ID_SkladVraceneZbozi", IDStredisko)
+    End Function
+
+    ''' <summary>Sklad odkupu strediska (ID_SkladOdkup); -1 zadny.</summary>
+    Public Shared Function IDSkladOdkup(ByVal IDStredisko As Integer) As Integer
+        Return SkladStrediska("ID_SkladOdkup", IDStredisko)
+    End Function
+
+    Private Shared Function SkladStrediska(ByVal Sloupec As String, ByVal IDStredisko As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT isnull(" & Sloupec & ",-1) FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDStredisko)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -235,6 +235,9 @@ Public Class User
         Licence = 9
         PrehledZavazky = 10
         PrehledPohledavky = 11
+        ' Sekce casti Reklamace (027).
+        Reklamace = 12
+        Vratky_List = 13
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -303,6 +306,19 @@ Public Class User
         OvlastniSpravceStredisek = 46
         PverenaProvozovna = 47
         PripojenaStrediska = 48
+        ' Volby sekci Reklamace a Zpetne listy (027).
+        NoFilter = Plny_pristup
+        NoStredisko = 49
+        MojeStredisko = 50
+        MojeStrediskoPodrizenePripojene = 51
+        VeSkupineMojeStredisko = 52
+        VeSkupineMojeStrediskoPodrizenePripojene = 53
+        MojePartnery = 54
+        Vlastnik_Odberatel = 55
+        OwnProvoz = 56
+        OwnProvoz_Pripojene = 57
+        OwnStreidsko = 58
+        OwnStredisko_Pripojene = 59
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>
@@ -336,6 +352,27 @@ Public Class User
         Finally
             Database.Close(cm)
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Omezeni seznamu podle role prihlaseneho uzivatele v sekci Sekce, jako JOIN za ostatni
+    ''' JOINy dotazu: vlastni zaznamy (SloupecVlastnik = uzivatel) nebo zaznamy strediska relace
+    ''' (SloupecStredisko). S plnym pristupem, bez role nebo s Pouzit = False prazdny text.
+    ''' </summary>
+    Public Shared Function SQL_ByUserRoleFilter(ByVal Pouzit As Boolean, ByVal Sekce As RoleSectionFilter, ByVal SloupecVlastnik As String, ByVal SloupecUzivatel As String, ByVal SloupecStredisko As String, ByVal SloupecSklad As String) As String
+        If Not Pouzit Then Return ""
+        Dim IDUser As Integer = CurrentConnection.mdCurrent.User.ID
+        If IDRole(IDUser) < 1 Then Return ""
+        Select Case RoleOption(IDUser, Sekce)
+            Case RoleSectionOption.Omezene_jen_vlastni, RoleSectionOption.MojePartnery, RoleSectionOption.Vlastnik_Odberatel, RoleSectionOption.AccessOwnOnly
+                If SloupecVlastnik = "" Then Return ""
+                Return " INNER JOIN UZIVATELE RoleFilterVlastnik ON RoleFilterVlastnik.ID = " & SloupecVlastnik & " AND RoleFilterVlastnik.ID = " & IDUser & " "
+            Case RoleSectionOption.MojeStredisko, RoleSectionOption.OwnStreidsko, RoleSectionOption.OwnProvoz, RoleSectionOption.Omezene_jen_sklady
+                If SloupecStredisko = "" Then Return ""
+                Return " INNER JOIN PROVOZOVNY_CIS_Strediska RoleFilterStredisko ON RoleFilterStredisko.ID = " & SloupecStredisko & " AND RoleFilterStredisko.ID = " & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko & " "
+            Case Else
+                Return ""
+        End Select
     End Function
 
     ''' <summary>Co role uzivatele skryva v cenach; bez role nic.</summary>

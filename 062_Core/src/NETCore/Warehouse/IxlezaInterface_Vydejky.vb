@@ -8,5 +8,8 @@ Public MustInherit Class IxlezaInterface_Vydejky
     ''' <summary>Otevre vydejku (dodaci list) s danym ID.</summary>
     Public MustOverride Sub Open(ByVal ID As Integer)
 
+    ''' <summary>Pruvodce vystavenim dobropisu k vydejkam (zpetne listy 027).</summary>
+    Public MustOverride Sub UI_ShowCreditNoteWizard()
+
 End Class
 End Namespace

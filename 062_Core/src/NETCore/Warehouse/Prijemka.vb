@@ -93,5 +93,32 @@ Public Class Prijemka
             Database.Close(cm)
         End Try
     End Function
+
+    Private Shared Function Udaj(ByVal Sloupec As String, ByVal ID As Integer) As Object
+        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM DOKLADY_Prijemky WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Sklad prijemky.</summary>
+    Public Shared Function IDSklad(ByVal ID As Integer) As Integer
+        Return CInt(Val(Udaj("ID_Sklad", ID) & ""))
+    End Function
+
+    ''' <summary>Cislo prijemky.</summary>
+    Public Shared Function Cislo(ByVal ID As Integer) As String
+        Return Trim(Udaj("Cislo", ID) & "")
+    End Function
+
+    ''' <summary>Datum prijemky; Nothing, kdyz neni.</summary>
+    Public Shared Function Datum(ByVal ID As Integer) As Object
+        Dim v As Object = Udaj("Datum", ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return Nothing
+        Return v
+    End Function
 End Class
 End Namespace

@@ -24,7 +24,7 @@ Public Class Vydejka
     ''' (-1 pri chybe).
     ''' </summary>
     Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDOdberatel As Integer, ByVal IDPrijemce As Integer, ByVal Druh As Enums.DruhVydeje,
-                                  ByVal IDSklad As Integer, ByVal Prevod As Boolean, ByVal IDObjednavka As Integer, ByVal Options As CreateOptions) As Integer
+                                  ByVal IDSklad As Integer, ByVal Prevod As Boolean, ByVal IDObjednavka As Integer, Optional ByVal Options As CreateOptions = Nothing) As Integer
         Return Prijemka.Zalozit(If(Prevod, Enums.DruhPohybu.PrevodZeSkladu, Enums.DruhPohybu.Vydej), Session, IDOdberatel, IDPrijemce, -1, Druh, IDSklad, IDObjednavka, Now)
     End Function
 
@@ -34,9 +34,9 @@ Public Class Vydejka
     ''' </summary>
     Public Shared Function CreateItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDVydejka As Integer, ByVal IDProdukt As Integer, ByVal IDSkladKarta As Integer, ByVal IDMJ As Integer,
                                       ByVal Mnozstvi As Double, ByVal Poznamka As String, ByVal CenaVydejni As Double, ByVal PC As Double, ByVal MOC As Double, ByVal IDMenaCeny As Integer,
-                                      ByVal SlevaProcenta As Double, ByVal BezDPH As Boolean, ByVal IDVyrobek As Integer, ByVal Zpracovat As Boolean, ByVal IDObjednavka As Integer,
-                                      ByVal IDPripad As Integer, ByVal IDObjednavkaPolozka As Integer, ByVal IDProdejce As Integer, ByVal IDParentItem As Integer, ByVal Negate As Boolean,
-                                      ByVal IDReklamace As Integer, ByVal IDOriginItem As Integer, ByVal IDVratka As Integer, ByVal IDVratkaPolozka As Integer, ByVal IDSklad As Integer, ByVal IDPozice As Integer) As Integer
+                                      ByVal SlevaProcenta As Double, ByVal BezDPH As Boolean, ByVal IDVyrobek As Integer, ByVal Zpracovat As Boolean, Optional ByVal IDObjednavka As Integer = -1,
+                                      Optional ByVal IDPripad As Integer = -1, Optional ByVal IDObjednavkaPolozka As Integer = -1, Optional ByVal IDProdejce As Integer = -1, Optional ByVal IDParentItem As Integer = -1, Optional ByVal Negate As Boolean = False,
+                                      Optional ByVal IDReklamace As Integer = -1, Optional ByVal IDOriginItem As Integer = -1, Optional ByVal IDVratka As Integer = -1, Optional ByVal IDVratkaPolozka As Integer = -1, Optional ByVal IDSklad As Integer = -1, Optional ByVal IDPozice As Integer = -1) As Integer
         Return Prijemka.ZapsatPolozku(IDVydejka, IDProdukt, IDSkladKarta, IDMJ, 0, Mnozstvi, Poznamka, CenaVydejni, Zpracovat)
     End Function
 
@@ -84,5 +84,71 @@ Public Class Vydejka
             Core.NETCore.Database.Close(cm)
         End Try
     End Function
+    Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
+        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM DOKLADY_Prijemky WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Sklad vydejky (DOKLADY_Prijemky.ID_Sklad).</summary>
+    Public Shared Function IDSklad(ByVal ID As Integer) As Integer
+        Return CInt(Val(Hodnota("ID_Sklad", ID) & ""))
+    End Function
+
+    ''' <summary>Datum vydejky; Nothing, kdyz neni.</summary>
+    Public Shared Function Datum(ByVal ID As Integer) As Object
+        Dim v As Object = Hodnota("Datum", ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return Nothing
+        Return v
+    End Function
+
+    ''' <summary>Doklad (DOKLADY), k nemuz vydejka patri; -1 zadny.</summary>
+    Public Shared Property IDDoklad(ByVal ID As Integer) As Integer
+        Get
+            Dim v As Object = Hodnota("ID_Doklad", ID)
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
+        End Get
+        Set(ByVal value As Integer)
+            Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET ID_Doklad=@Doklad WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Doklad", value)
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
+
+    ''' <summary>Vsechny polozky vydejky IDVydejka prevede na doklad IDDoklad a vydejku k nemu priradi.</summary>
+    Public Shared Sub VydejkaDoDokladu(ByVal IDDoklad As Integer, ByVal IDVydejka As Integer)
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Doklad=@Doklad WHERE ID_Prijemka=@Vydejka", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Doklad", IDDoklad)
+            cm.Parameters.AddWithValue("@Vydejka", IDVydejka)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+        Vydejka.IDDoklad(IDVydejka) = IDDoklad
+    End Sub
+
+    ''' <summary>Polozku vydejky IDPolozka prevede na doklad IDDoklad.</summary>
+    Public Shared Sub PolozkaDoDokladu(ByVal IDDoklad As Integer, ByVal IDPolozka As Integer)
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Doklad=@Doklad WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Doklad", IDDoklad)
+            cm.Parameters.AddWithValue("@ID", IDPolozka)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
 End Class
 End Namespace

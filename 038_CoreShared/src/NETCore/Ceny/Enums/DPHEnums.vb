@@ -5,6 +5,7 @@ Public Enum RefferencePriceLevel
   Price2 = 2
   GroupLevel1 = 1
   GroupLevel2 = 2
+    Level1 = 1
 End Enum
 
 ''' <summary>

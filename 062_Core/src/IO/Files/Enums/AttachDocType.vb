@@ -29,5 +29,12 @@ Public Enum AttachDocType
     Prijmovy_pokladní_dokald = 7
     PrijmovyDoklad = 7
     VydajovyPokladni_doklad = 7
+    ''' <summary>Bez typu (navrhar 027).</summary>
+    Unknown = 0
+    Unknow = 0
+    ''' <summary>Reklamace (REKLAMACE), zpetny list (VRACENKY) a jeho polozka.</summary>
+    Reklamace = 27
+    ZpetnyList = 28
+    adt_Vraceny_polozka = 29
 End Enum
 End Namespace

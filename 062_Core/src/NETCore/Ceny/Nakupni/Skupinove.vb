@@ -97,5 +97,34 @@ Public Class Skupinove
             If CInt(itm.DataValue) = Selected Then cbo.SelectedItem = itm
         Next
     End Sub
+
+    ''' <summary>
+    ''' Referencni nakupni cena produktu na skladu: skladova cena jeho karty, bez karty nebo bez
+    ''' ceny nakupni cena produktu (SKLAD_Produkty.Cena_Nakupni).
+    ''' </summary>
+    Public Shared Function GetRCPrice(ByVal IDProdukt As Integer, ByVal IDSklad As Integer, Optional ByVal Level As Core.[Shared].NETCore.Ceny.Enums.RefferencePriceLevel = Core.[Shared].NETCore.Ceny.Enums.RefferencePriceLevel.SystemDefault) As Double
+        Dim cm As New SqlCommand("SELECT isnull((SELECT TOP 1 Cena_Skladova FROM SKLAD_Karty WHERE ID_Produkt=@Produkt AND ID_Sklad=@Sklad AND isnull(Cena_Skladova,0)>0), " &
+                                 "(SELECT Cena_Nakupni FROM SKLAD_Produkty WHERE ID=@Produkt))", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Produkt", IDProdukt)
+            cm.Parameters.AddWithValue("@Sklad", IDSklad)
+            Return Database.cSysnum(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Referencni cena podle pravidla IDRule (-1 vychozi); pravidlo s procentem ji o nej upravi.</summary>
+    Public Shared Function GetRCPrice(ByVal IDProdukt As Integer, ByVal IDSklad As Integer, ByVal IDRule As Integer, ByVal PodlePravidla As Boolean, ByVal Level As Core.[Shared].NETCore.Ceny.Enums.RefferencePriceLevel) As Double
+        Dim Cena As Double = GetRCPrice(IDProdukt, IDSklad, Level)
+        If Not PodlePravidla OrElse IDRule < 1 Then Return Cena
+        Dim cm As New SqlCommand("SELECT RulePercent FROM SKLAD_Produkty_Cena_RCRules WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDRule)
+            Return Cena * (1 + Database.cSysnum(cm.ExecuteScalar & "") / 100)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -19,5 +19,101 @@ Public Class Doklad
     Public Shared Function IDDodavatel(ByVal IDDoklad As Integer) As Integer
         Return UniversalController.IDPartner(IDDoklad)
     End Function
+
+    ''' <summary>
+    ''' Zalozi prijaty doklad (DOKLADY, typ prijate) druhu Druh od dodavatele IDKontakt s cislem,
+    ''' daty, uctovacim obdobim a menou; vraci jeho ID.
+    ''' </summary>
+    Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal Druh As Vydane.Enums.Druhy, ByVal IDKontakt As Integer, ByVal IDPrijemce As Integer, ByVal IDStredisko As Integer,
+                                  ByVal Cislo As String, ByVal Datum As Date, ByVal DatumSplatnosti As Date, ByVal DatumZdanPlneni As Date, ByVal DatumPrijeti As Date, ByVal Uhrazeno As Boolean,
+                                  ByVal Zahranicni As Boolean, ByVal Storno As Boolean, ByVal Rok As Integer, ByVal Mesic As Integer, ByVal IDMena As Integer, ByVal Kurz As Double, ByVal Kurz2 As Double) As Integer
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, ID_Prijemce, ID_Stredisko, ID_Sklad, ID_Uzivatel, Cislo_Dokladu, Datum, Datum_Splatnost, Datum_ZdanPlneni, Datum_Prijeti, " &
+                                 "Je_Uhrazeno, Je_Zahranicni, Je_Storno, UCT_Rok, UCT_Mesic, ID_Mena, Kurz, Kurz2, Castka_Celkem) VALUES (@Typ, @Druh, @Kontakt, @Prijemce, @Stredisko, @Sklad, @Uzivatel, @Cislo, @Datum, @Splatnost, " &
+                                 "@Zdan, @Prijeti, @Uhrazeno, @Zahranicni, @Storno, @Rok, @Mesic, @Mena, @Kurz, @Kurz2, 0) SELECT SCOPE_IDENTITY()", Database.Connection)
+        Try
+            Dim p() As Object = {"@Typ", CInt(Vydane.Enums.Typy.Prijate), "@Druh", CInt(Druh), "@Kontakt", IDKontakt, "@Prijemce", IDPrijemce, "@Stredisko", IDStredisko, "@Sklad", Session.IDSklad,
+                                 "@Uzivatel", CurrentConnection.mdCurrent.User.ID, "@Cislo", Cislo & "", "@Datum", Datum, "@Splatnost", DatumSplatnosti, "@Zdan", DatumZdanPlneni, "@Prijeti", DatumPrijeti,
+                                 "@Uhrazeno", If(Uhrazeno, 1, 0), "@Zahranicni", If(Zahranicni, 1, 0), "@Storno", If(Storno, 1, 0), "@Rok", Rok, "@Mesic", Mesic, "@Mena", IDMena, "@Kurz", Kurz, "@Kurz2", Kurz2}
+            For i As Integer = 0 To p.Length - 1 Step 2
+                cm.Parameters.AddWithValue(CStr(p(i)), p(i + 1))
+            Next
+            Return CInt(cm.ExecuteScalar)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Prida na prijaty doklad IDDoklad polozku zbozi skupiny IDSkupina v mnozstvi Mnozstvi s cenou
+    ''' za MJ a celkem (bez dane a s dani); vraci ID polozky.
+    ''' </summary>
+    Public Shared Function CreateItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Zobrazeni As Enums.TypZobrazeniPolozek, ByVal BezDPH As Boolean, ByVal IDTyp As Integer,
+                                      ByVal Mnozstvi As Double, ByVal IDSkupina As Integer, ByVal Kod As String, ByVal Nazev As String, ByVal Text As String, ByVal CenaMJ As Double, ByVal CenaCelkem As Double,
+                                      ByVal SazbaDPH As Double, ByVal CenaMJsDPH As Double, ByVal CenaCelkemsDPH As Double, ByVal Poznamka As String, ByVal Zpracovat As Boolean) As Integer
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, Mnozstvi_Prijem, Cena_MJ, Cena_MJ_PoSleve, Cena_MJ_Nakupni, Cena_Celkem_PoSleve, Poznamka) " &
+                                 "VALUES (@Doklad, @Typ, @Produkt, @Mnozstvi, @Cena, @Cena, @Cena, @Celkem, @Poznamka) SELECT SCOPE_IDENTITY()", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Doklad", IDDoklad)
+            cm.Parameters.AddWithValue("@Typ", IDTyp)
+            cm.Parameters.AddWithValue("@Produkt", IDSkupina)
+            cm.Parameters.AddWithValue("@Mnozstvi", Mnozstvi)
+            cm.Parameters.AddWithValue("@Cena", CenaMJ)
+            cm.Parameters.AddWithValue("@Celkem", CenaCelkem)
+            cm.Parameters.AddWithValue("@Poznamka", Poznamka & "")
+            Return CInt(cm.ExecuteScalar)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Naskladni polozky prijateho dokladu, ktere jeste nejsou na prijemce: zalozi prijemku od
+    ''' dodavatele dokladu do skladu IDSklad a zapise na ni polozky (karty se zalozi).
+    ''' </summary>
+    Public Shared Sub NaskladnitDoklad(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Zobrazeni As Enums.TypZobrazeniPolozek, ByVal IDSklad As Integer, ByVal IDStredisko As Integer,
+                                       ByVal Zpracovat As Boolean, ByVal PriChybe As EDI.EDIAutomaterErrBehavior, ByVal Tichy As Boolean, ByVal Zamknout As Boolean)
+        Dim Polozky As New DataTable
+        Dim cm As New SqlCommand("SELECT ID, ID_Produkt, Mnozstvi_Prijem, Cena_MJ_Nakupni, Poznamka FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDDoklad)
+            Polozky.Load(cm.ExecuteReader)
+        Finally
+            Database.Close(cm)
+        End Try
+        If Polozky.Rows.Count = 0 Then Exit Sub
+        Dim SkladSession As New CurrentConnection.CurrentSessionInfo(IDStredisko, IDSklad)
+        Dim IDPrijemka As Integer = Warehouse.Prijemka.Create(SkladSession, IDDodavatel(IDDoklad), -1, Warehouse.Enums.DruhPrijmu.BeznyPrijem, Now)
+        For Each Radek As DataRow In Polozky.Rows
+            Dim IDProdukt As Integer = CInt(Val(Radek("ID_Produkt") & ""))
+            Dim IDKarta As Integer = Warehouse.SkladoveKarty.Karta.GetID(IDProdukt, IDSklad, True)
+            Dim Cena As Double = Database.cSysnum(Radek("Cena_MJ_Nakupni") & "")
+            Warehouse.Prijemka.CreateItem(IDPrijemka, IDProdukt, IDKarta, -1, Database.cSysnum(Radek("Mnozstvi_Prijem") & ""), Radek("Poznamka") & "", Cena, Cena, 0)
+            cm = New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Prijemka=@Prijemka, ID_SkladKarta=@Karta WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Prijemka", IDPrijemka)
+                cm.Parameters.AddWithValue("@Karta", IDKarta)
+                cm.Parameters.AddWithValue("@ID", CInt(Radek("ID")))
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>Prepocte castky dokladu ze soucu jeho polozek.</summary>
+    Public Shared Sub PrepocetCastek(ByVal ID As Integer)
+        Vydane.Doklad.PrepocetDokladu(ID)
+    End Sub
+
+    ''' <summary>Uzamkne doklad proti zmenam (DOKLADY.Uzamceno).</summary>
+    Public Shared Sub FullDocumentLock(ByVal ID As Integer)
+        Dim cm As New SqlCommand("UPDATE DOKLADY SET Uzamceno=1 WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
 End Class
 End Namespace

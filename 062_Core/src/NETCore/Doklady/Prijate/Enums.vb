@@ -7,6 +7,14 @@ Namespace NETCore.Doklady.Prijate.Enums
         Faktura_prijata = 1
         Dobropis_fa_prijata = 8
         OpravnyDanovyDoklad = 8
+        Prijata_faktura = 1
+    End Enum
+
+    ''' <summary>Jak seznam prijatych dokladu ukazuje polozky (027 Add_Polozka).</summary>
+    Public Enum TypZobrazeniPolozek
+        Vse = 0
+        Zbozi = 1
+        PolozkaSkladova = Zbozi
     End Enum
 
 End Namespace

@@ -38,5 +38,104 @@ Public Class Doklad
             Core.NETCore.Database.Close(cmd)
         End Try
     End Function
+
+    ''' <summary>Volby zalozeni vydaneho dokladu (Create).</summary>
+    Public Class CreateOptions
+        Public DruhDokladu As Enums.Druhy = Enums.Druhy.Faktura
+        Public IDPartner As Integer = -1
+        Public IDPrijemce As Integer = -1
+        Public IDFormaUhrady As Integer = -1
+        ''' <summary>Puvodni doklad, k nemuz se dobropis vystavuje.</summary>
+        Public IDOriginDocument As Integer = -1
+    End Class
+
+    ''' <summary>
+    ''' Zalozi vydany doklad (DOKLADY, typ vydane) druhu a partnera dle Options, na stredisku a sklade
+    ''' relace; vraci jeho ID.
+    ''' </summary>
+    Public Shared Function Create(ByVal Options As CreateOptions) As Integer
+        Dim Session = CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Stredisko, ID_Sklad, ID_Uzivatel, ID_OriginDocument, ID_Mena_Cizi, TypCeny, Castka_Celkem) " &
+                                 "VALUES (@Typ, @Druh, GETDATE(), @Partner, @Prijemce, @Forma, @Stredisko, @Sklad, @Uzivatel, @Origin, (SELECT ID_Mena_Cizi FROM DOKLADY WHERE ID=@Origin), @TypCeny, 0) SELECT SCOPE_IDENTITY()", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Typ", CInt(Enums.Typy.Vydane))
+            cm.Parameters.AddWithValue("@Druh", CInt(Options.DruhDokladu))
+            cm.Parameters.AddWithValue("@Partner", Options.IDPartner)
+            cm.Parameters.AddWithValue("@Prijemce", Options.IDPrijemce)
+            cm.Parameters.AddWithValue("@Forma", Options.IDFormaUhrady)
+            cm.Parameters.AddWithValue("@Stredisko", Session.IDStredisko)
+            cm.Parameters.AddWithValue("@Sklad", Session.IDSklad)
+            cm.Parameters.AddWithValue("@Uzivatel", CurrentConnection.mdCurrent.User.ID)
+            cm.Parameters.AddWithValue("@Origin", Options.IDOriginDocument)
+            cm.Parameters.AddWithValue("@TypCeny", CInt(Enums.TypCeny.S_Dani))
+            Return CInt(cm.ExecuteScalar)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
+        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM DOKLADY WITH (NOLOCK) WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Cizi mena dokladu; -1, kdyz ji doklad nema nebo doklad neni.</summary>
+    Public Shared Function IDMenaCizi(ByVal ID As Integer) As Integer
+        Dim v As Object = Hodnota("ID_Mena_Cizi", ID)
+        If v Is Nothing OrElse IsDBNull(v) OrElse CInt(v) < 1 Then Return -1
+        Return CInt(v)
+    End Function
+
+    ''' <summary>Zda jsou ceny dokladu s dani (DOKLADY.TypCeny); nezadano = s dani.</summary>
+    Public Shared Function TypCeny(ByVal ID As Integer) As Enums.TypCeny
+        Dim v As Integer = CInt(Val(Hodnota("TypCeny", ID) & ""))
+        If v = Enums.TypCeny.Bez_Dane Then Return Enums.TypCeny.Bez_Dane
+        Return Enums.TypCeny.S_Dani
+    End Function
+
+    ''' <summary>Prepocte castku dokladu ze soucu jeho polozek.</summary>
+    Public Shared Sub PrepocetDokladu(ByVal ID As Integer)
+        Dim cm As New SqlCommand("UPDATE DOKLADY SET Castka_Celkem = (SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID), " &
+                                 "Castka = (SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID) WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Polozky dokladu, ktere jeste nejsou na skladovem dokladu, zapise na novou vydejku skladu
+    ''' relace (vydejka patri k dokladu). Vraci ID vydejky; -1, kdyz nebylo co zapsat.
+    ''' </summary>
+    Public Shared Function ZapsatNaSklad(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal Zpracovat As Boolean) As Integer
+        Dim Polozky As New DataTable
+        Dim cm As New SqlCommand("SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Polozky.Load(cm.ExecuteReader)
+        Finally
+            Database.Close(cm)
+        End Try
+        If Polozky.Rows.Count = 0 Then Return -1
+        Dim IDPartner As Integer = CInt(Val(Hodnota("ID_Kontakt", ID) & ""))
+        Dim IDVydejka As Integer = Warehouse.Vydejka.Create(Session, IDPartner, IDPartner, Warehouse.Enums.DruhVydeje.VratkaOdZakaznika, Session.IDSklad, False, -1)
+        cm = New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Prijemka=@Vydejka WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Vydejka", IDVydejka)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+        Warehouse.Vydejka.IDDoklad(IDVydejka) = ID
+        Return IDVydejka
+    End Function
 End Class
 End Namespace

@@ -36,6 +36,10 @@ Namespace NETCore.Doklady.Vydane.Enums
         ApplikacniList = 5
         Factoring = 15559
         dobropisc = 8
+        ' Dobropisy, jak je jmenuje 027.
+        Dobropisovy = 8
+        Dobropis_Vydany = 8
+        Prijata_faktura = 1
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
@@ -52,6 +56,13 @@ Namespace NETCore.Doklady.Vydane.Enums
     ''' <summary>Vychozi tiskopisy vydanych dokladu (NETCore.Documents.Settings.Printing.IDBaseReport).</summary>
     Public Enum VychoziTiskopisy
         AB_DodaciList = 1
+        Tisk_Zpětného_listu_Rekl = 27
+    End Enum
+
+    ''' <summary>Ceny dokladu (DOKLADY.TypCeny): s dani nebo bez dane.</summary>
+    Public Enum TypCeny
+        S_Dani = 1
+        Bez_Dane = 2
     End Enum
 
     ''' <summary>Typy položek dokladů (DOKLADY_Polozky.ID_Typ, DOKLADY_Polozky_Typy).</summary>

@@ -25,5 +25,9 @@ Public Enum UserTypes
     Personal = All
     ''' <summary>Zamestnanci, jako Employee.</summary>
     Zam = Employee
+    ''' <summary>Vsichni zamestnanci, jako Employee.</summary>
+    AllEmployees = Employee
+    ''' <summary>Podpora (zpetne listy 027): zamestnanci, jako Employee.</summary>
+    Support = Employee
 End Enum
 End Namespace

@@ -13,5 +13,9 @@ Public Enum DruhVydeje
     Rezie = 202
     InterniPrevod = 203
     Rezervace = 204
+    ''' <summary>Vratka od zakaznika (reklamace 027).</summary>
+    VratkaOdZakaznika = 27
+    ''' <summary>Zapis reklamovane veci na sklad vraceneho zbozi (zpetne listy 027).</summary>
+    ZapisReklamovaneVeci = 28
 End Enum
 End Namespace

@@ -5,5 +5,6 @@ Namespace NETCore.Doklady.Vydane.Enums
 Public Enum StavUhrady
     Vse = -1
     NEZADAN = Vse
+    Vsechny = Vse
 End Enum
 End Namespace

@@ -1,0 +1,14 @@
+Partial Public Class CoreOld
+    ''' <summary>
+    ''' Ciselniky (a_Ciselnik) podle ucelu, jak je jmenuji casti: hodnota je ID ciselniku.
+    ''' </summary>
+    Public Enum enums_CntrType
+        ''' <summary>Zpusob dopravy (ciselnik 10).</summary>
+        ZpusobDopravy = 10
+        ''' <summary>Duvod neuznani reklamace (ciselnik 24), i dodavatelem.</summary>
+        DuvodReklamace = 24
+        DuvodReklamace_Dod = 24
+        ''' <summary>Popis zavady reklamace (ciselnik 25).</summary>
+        PopisZavady = 25
+    End Enum
+End Class

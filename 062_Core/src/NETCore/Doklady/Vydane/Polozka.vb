@@ -1,0 +1,120 @@
+Imports System.Data.SqlClient
+
+Namespace NETCore.Doklady.Vydane
+''' <summary>
+''' Polozka vydaneho dokladu (DOKLADY_Polozky s ID_Doklad): udaje polozky a zalozeni polozky
+''' (i v cizi mene) a kopie polozky na vydejku.
+''' </summary>
+Public Class Polozka
+    Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
+        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM DOKLADY_Polozky WITH (NOLOCK) WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Private Shared Function Cislo(ByVal Sloupec As String, ByVal ID As Integer) As Integer
+        Dim v As Object = Hodnota(Sloupec, ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(Val(v & ""))
+    End Function
+
+    Private Shared Function Castka(ByVal Sloupec As String, ByVal ID As Integer) As Double
+        Return Database.cSysnum(Hodnota(Sloupec, ID) & "")
+    End Function
+
+    Public Shared Function IDDoklad(ByVal ID As Integer) As Integer
+        Return Cislo("ID_Doklad", ID)
+    End Function
+
+    ''' <summary>Skladovy doklad (vydejka) polozky (ID_Prijemka).</summary>
+    Public Shared Function IDDokladSkladovy(ByVal ID As Integer) As Integer
+        Return Cislo("ID_Prijemka", ID)
+    End Function
+
+    Public Shared Function IDProdukt(ByVal ID As Integer) As Integer
+        Return Cislo("ID_Produkt", ID)
+    End Function
+
+    Public Shared Function IDSkladKarta(ByVal ID As Integer) As Integer
+        Return Cislo("ID_SkladKarta", ID)
+    End Function
+
+    Public Shared Function IDMernaJednotka(ByVal ID As Integer) As Integer
+        Return Cislo("ID_MJ", ID)
+    End Function
+
+    Public Shared Function IDProdejce(ByVal ID As Integer) As Integer
+        Return Cislo("ID_Prodejce", ID)
+    End Function
+
+    ''' <summary>Cena za MJ v mene dokladu po sleve.</summary>
+    Public Shared Function CenaMJCiziPoSleve(ByVal ID As Integer) As Double
+        Return Castka("Cena_MJ_PoSleve", ID)
+    End Function
+
+    ''' <summary>Cena za MJ v mene dokladu pred slevou.</summary>
+    Public Shared Function CenaMJCizi(ByVal ID As Integer) As Double
+        Return Castka("Cena_MJ", ID)
+    End Function
+
+    ''' <summary>Skladova (nakupni) cena za MJ.</summary>
+    Public Shared Function CenaMJSkladova(ByVal ID As Integer) As Double
+        Return Castka("Cena_MJ_Nakupni", ID)
+    End Function
+
+    Public Shared Function SlevaProcenta(ByVal ID As Integer) As Double
+        Return Castka("SlevaProcenta", ID)
+    End Function
+
+    ''' <summary>
+    ''' Zalozi polozku dokladu IDDoklad v jeho mene (CenaCizi pred slevou, CenaCiziPoSleve po ni,
+    ''' CenaSkladova skladova); Negate ji zapise zaporne (dobropis). Vraci ID polozky.
+    ''' </summary>
+    Public Shared Function CreateItemOtherCurrency(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal IDProdukt As Integer, ByVal IDSkladKarta As Integer, ByVal IDMJ As Integer,
+                                                   ByVal Mnozstvi As Double, ByVal Poznamka As String, ByVal CenaSkladova As Double, ByVal CenaCiziPoSleve As Double, ByVal CenaCizi As Double, ByVal IDMena As Integer,
+                                                   ByVal SlevaProcenta As Double, ByVal SDPH As Boolean, ByVal IDVyrobek As Integer, ByVal Zpracovat As Boolean, ByVal IDObjednavka As Integer,
+                                                   ByVal IDPripad As Integer, ByVal IDObjednavkaPolozka As Integer, ByVal IDProdejce As Integer, ByVal IDParentItem As Integer, ByVal Negate As Boolean,
+                                                   ByVal IDReklamace As Integer, ByVal IDOriginItem As Integer, ByVal IDVratka As Integer, ByVal IDVratkaPolozka As Integer, ByVal IDPozice As Integer) As Integer
+        Dim M As Double = If(Negate, -Math.Abs(Mnozstvi), Mnozstvi)
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem, ID_Vratka, ID_VratkaPolozka) " &
+                                 "VALUES (@Doklad, 1, @Produkt, @Karta, @MJ, @M, @Sklad, @Cena, @PoSleve, @Celkem, @Sleva, @Poznamka, @Prodejce, @Reklamace, @Origin, @Vratka, @VratkaPolozka) SELECT SCOPE_IDENTITY()", Database.Connection)
+        Try
+            Dim p() As Object = {"@Doklad", IDDoklad, "@Produkt", IDProdukt, "@Karta", IDSkladKarta, "@MJ", IDMJ, "@M", M, "@Sklad", CenaSkladova, "@Cena", CenaCizi, "@PoSleve", CenaCiziPoSleve,
+                                 "@Celkem", M * CenaCiziPoSleve, "@Sleva", SlevaProcenta, "@Poznamka", Poznamka & "", "@Prodejce", IDProdejce, "@Reklamace", IDReklamace, "@Origin", IDOriginItem,
+                                 "@Vratka", IDVratka, "@VratkaPolozka", IDVratkaPolozka}
+            For i As Integer = 0 To p.Length - 1 Step 2
+                cm.Parameters.AddWithValue(CStr(p(i)), p(i + 1))
+            Next
+            Return CInt(cm.ExecuteScalar)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Zkopiruje polozku IDPolozka (v mnozstvi Mnozstvi, Negate zaporne) na vydejku IDVydejka pro
+    ''' doklad IDDoklad, s odkazem na reklamaci IDReklamace a puvodni polozku. Vraci ID nove polozky.
+    ''' </summary>
+    Public Shared Function CopyItemOut(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDPolozka As Integer, ByVal IDDoklad As Integer, ByVal Negate As Boolean, ByVal IDVydejka As Integer,
+                                       ByVal Zpracovat As Boolean, ByVal SlevaProcenta As Double, ByVal IDProdejce As Integer, ByVal IDReklamace As Integer, ByVal Mnozstvi As Double) As Integer
+        Dim M As Double = If(Negate, -Math.Abs(Mnozstvi), Mnozstvi)
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Prijemka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem) " &
+                                 "SELECT @Doklad, @Vydejka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, @M, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, @M * Cena_MJ_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, @Reklamace, ID " &
+                                 "FROM DOKLADY_Polozky WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Doklad", IDDoklad)
+            cm.Parameters.AddWithValue("@Vydejka", IDVydejka)
+            cm.Parameters.AddWithValue("@M", M)
+            cm.Parameters.AddWithValue("@Reklamace", IDReklamace)
+            cm.Parameters.AddWithValue("@ID", IDPolozka)
+            Return CInt(Val(cm.ExecuteScalar & ""))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+End Class
+End Namespace

@@ -1,0 +1,130 @@
+Imports System.Data.SqlClient
+
+Namespace NETCore.ZpetneListy
+''' <summary>
+''' Polozka zpetneho listu (VRACENKY_Polozky): vazby na skladove doklady a dobropis, reseni,
+''' mnozstvi, stav.
+''' </summary>
+Public Class Polozka
+    Friend Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
+        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM VRACENKY_Polozky WITH (NOLOCK) WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Friend Shared Sub Nastav(ByVal Sloupec As String, ByVal ID As Integer, ByVal Value As Object)
+        Dim cm As New SqlCommand("UPDATE VRACENKY_Polozky SET " & Sloupec & "=@Value WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Value", If(Value, DBNull.Value))
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    Private Shared Function Cislo(ByVal Sloupec As String, ByVal ID As Integer) As Integer
+        Dim v As Object = Hodnota(Sloupec, ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(Val(v & ""))
+    End Function
+
+    ''' <summary>Minusova vydejka (vratka), na niz byla polozka vracena na sklad; -1 zadna.</summary>
+    Public Shared Property IDVydejka(ByVal ID As Integer) As Integer
+        Get
+            Return Cislo("ID_Vydejka", ID)
+        End Get
+        Set(ByVal value As Integer)
+            Nastav("ID_Vydejka", ID, value)
+            RefreshState(ID)
+        End Set
+    End Property
+
+    ''' <summary>Prijemka (odkup) polozky; -1 zadna.</summary>
+    Public Shared Property IDPrijemka(ByVal ID As Integer) As Integer
+        Get
+            Return Cislo("ID_Prijemka", ID)
+        End Get
+        Set(ByVal value As Integer)
+            Nastav("ID_Prijemka", ID, value)
+            RefreshState(ID)
+        End Set
+    End Property
+
+    ''' <summary>Dobropis vystaveny zakaznikovi za polozku; -1 zadny.</summary>
+    Public Shared Property IDDobropis(ByVal ID As Integer) As Integer
+        Get
+            Return Cislo("RS_Dobropis_ID", ID)
+        End Get
+        Set(ByVal value As Integer)
+            Nastav("RS_Dobropis_ID", ID, value)
+            RefreshState(ID)
+        End Set
+    End Property
+
+    Public Shared Function IDReseni(ByVal ID As Integer) As Enums.Solution
+        Return CType(Cislo("ID_Reseni", ID), Enums.Solution)
+    End Function
+
+    Public Shared Function IDProdukt(ByVal ID As Integer) As Integer
+        Return Cislo("ID_Produkt", ID)
+    End Function
+
+    Public Shared Function Mnozstvi(ByVal ID As Integer) As Double
+        Return Database.cSysnum(Hodnota("Mnozstvi", ID) & "")
+    End Function
+
+    ''' <summary>Spoluucast zakaznika v procentech (Kulance_Spoluucast).</summary>
+    Public Shared Function ComplicityPercent(ByVal ID As Integer) As Double
+        Return Database.cSysnum(Hodnota("Kulance_Spoluucast", ID) & "")
+    End Function
+
+    ''' <summary>Datum skladoveho dokladu, jimz byla vracena polozka puvodne vydana; Nothing, kdyz neni.</summary>
+    Public Shared Function DatumPuvodniVydejky(ByVal ID As Integer) As Object
+        Dim cm As New SqlCommand("SELECT P.Datum FROM VRACENKY_Polozky V JOIN DOKLADY_Polozky DP ON DP.ID=V.ID_Doklad_Polozka JOIN DOKLADY_Prijemky P ON P.ID=DP.ID_Prijemka WHERE V.ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Dim v As Object = cm.ExecuteScalar
+            If v Is Nothing OrElse IsDBNull(v) Then Return Nothing
+            Return v
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Zbozi polozky fyzicky doslo: datum prijeti zbozi je ted.</summary>
+    Public Shared Sub FyzickyPrijato(ByVal ID As Integer)
+        Nastav("DT_PrijetiZbozi", ID, Now)
+        RefreshState(ID)
+    End Sub
+
+    ''' <summary>Smaze polozku; polozku zapsanou na sklad nebo na dobropis smazat nelze (False).</summary>
+    Public Shared Function Delete(ByVal ID As Integer) As Boolean
+        If IDVydejka(ID) > 0 OrElse IDPrijemka(ID) > 0 OrElse IDDobropis(ID) > 0 Then
+            Ixleza.Controls.UI.MsgboxTranslated("Položka je zapsána na skladě nebo na dobropisu, nelze ji odstranit.", MsgBoxStyle.Information, Nothing, "")
+            Return False
+        End If
+        Return Database.DeleteRecord("VRACENKY_Polozky", ID, True)
+    End Function
+
+    ''' <summary>
+    ''' Prepocte stav polozky (STAV_IDStav, VRACENKY_Stavy): 1 prijata, 2 posouzena, 3 vyresena
+    ''' (reseni zvoleno a provedeno skladovym dokladem nebo dobropisem, nebo storno).
+    ''' </summary>
+    Public Shared Sub RefreshState(ByVal ID As Integer)
+        Dim cm As New SqlCommand("UPDATE VRACENKY_Polozky SET STAV_IDStav = CASE " &
+                                 "WHEN isnull(ID_Reseni,0)=5 OR (isnull(ID_Reseni,0)>0 AND (isnull(ID_Vydejka,-1)>0 OR isnull(ID_Prijemka,-1)>0 OR isnull(RS_Dobropis_ID,-1)>0)) THEN 3 " &
+                                 "WHEN isnull(CH_Posouzeno,0)=1 THEN 2 ELSE 1 END WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+End Class
+End Namespace

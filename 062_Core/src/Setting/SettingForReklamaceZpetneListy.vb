@@ -1,0 +1,24 @@
+Imports System.Data.SqlClient
+
+Namespace Setting
+''' <summary>Nastaveni reklamaci a zpetnych listu (027).</summary>
+Public Class SettingForReklamaceZpetneListy
+    ''' <summary>
+    ''' Pravidlo referencni ceny (SKLAD_Produkty_Cena_RCRules), podle nehoz se nabizi cena odkupu
+    ''' vracene polozky (Z_SYSTEM_GLOBAL_SETTING SET_ID 100027001); -1 vychozi.
+    ''' </summary>
+    Public Shared ReadOnly Property RCPravidloProOdkup As Integer
+        Get
+            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", Global.Core.NETCore.Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@ID", 100027001)
+                Dim v As String = Cmd.ExecuteScalar & ""
+                If v = "" Then Return -1
+                Return CInt(Val(v))
+            Finally
+                Global.Core.NETCore.Database.Close(Cmd)
+            End Try
+        End Get
+    End Property
+End Class
+End Namespace
