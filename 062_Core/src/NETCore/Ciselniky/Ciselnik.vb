@@ -38,6 +38,8 @@ Public Class Ciselnik
             Database.Close(rd, cm)
         End Try
         Cbo.Value = IDVybrana
+        ' Bez polozky IDVybrana je vybrana prazdna polozka (ulozeni cte SelectedItem.DataValue).
+        If Cbo.SelectedItem Is Nothing AndAlso PrazdnaPolozka Then Cbo.Value = -1
     End Sub
 
     ''' <summary>

@@ -83,13 +83,13 @@ Public Class Polozka
         Return Database.cSysnum(Hodnota("Kulance_Spoluucast", ID) & "")
     End Function
 
-    ''' <summary>Datum skladoveho dokladu, jimz byla vracena polozka puvodne vydana; Nothing, kdyz neni.</summary>
+    ''' <summary>Datum skladoveho dokladu, jimz byla vracena polozka puvodne vydana; DBNull, kdyz neni.</summary>
     Public Shared Function DatumPuvodniVydejky(ByVal ID As Integer) As Object
         Dim cm As New SqlCommand("SELECT P.Datum FROM VRACENKY_Polozky V JOIN DOKLADY_Polozky DP ON DP.ID=V.ID_Doklad_Polozka JOIN DOKLADY_Prijemky P ON P.ID=DP.ID_Prijemka WHERE V.ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", ID)
             Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return Nothing
+            If v Is Nothing Then Return DBNull.Value
             Return v
         Finally
             Database.Close(cm)

@@ -1,0 +1,220 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+Imports Infragistics.Win.UltraWinToolbars
+Imports IxleZa.Reklamace
+
+''' <summary>
+''' 027 Reklamace on the SQL Server stand-in, on a partner and a product (card with its group) of
+''' the test's own: a customer's claim entered through the claims list (REKLAM_ODBER) and its
+''' partner picker, its goods first taken in without the product card, which the claim refuses; the
+''' claims list as the supplier claims key opens it (REKLAM_DODAV); a return (VRACENKY) entered
+''' for the partner's branch.
+''' </summary>
+<Collection("Start")>
+Public Class ReklamaceTests
+    Implements IDisposable
+
+    Private ReadOnly Made As New List(Of String)
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+    Private ReadOnly Partner, Dodavatel, Skupina, Produkt As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        ' What the program's start maps (IxlezaAppFramework.MapClasses).
+        Core.NETCore.Partneri.Partner.SetNew(Ixleza.Partneri.PCLInterface_Partneri.GetNew)
+        ' 027's texts are in Czech and Polish only.
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        Core.NETCore.Reklamace.Reklamace.SetNew(PCLReklamace.GetInterface)
+        Core.NETCore.ZpetneListy.ZpetnyList.SetNew(PCLZpetneListy.GetInterface)
+        Partner = Insert("SYSTEM_Kontakty", "INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu) VALUES (N'Zákazník 027', 0)")
+        Dodavatel = Insert("SYSTEM_Kontakty", "INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, JeDodavatel_Zkratka) VALUES (N'Dodavatel 027', 0, N'DOD027')")
+        Skupina = Insert("SKLAD_Produkty", "INSERT INTO SKLAD_Produkty (Kod_Zbozi, Nazev_Polozky) VALUES (N'R027', N'Čerpadlo 027')")
+        Produkt = Insert("SKLAD_Produkty", "INSERT INTO SKLAD_Produkty (Kod_Zbozi, Nazev_Polozky, ID_Parent, ID_Dodavatel) VALUES (N'R027-D', N'Čerpadlo 027', " & Skupina & ", " & Dodavatel & ")")
+        Made.Insert(0, "DELETE FROM REKLAMACE WHERE ID_Kontakt=" & Partner)
+        Made.Insert(0, "DELETE FROM VRACENKY_Polozky WHERE ID_Vracenka IN (SELECT ID FROM VRACENKY WHERE ID_Kontakt=" & Partner & ")")
+        Made.Insert(0, "DELETE FROM VRACENKY WHERE ID_Kontakt=" & Partner)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
+        For Each f In Application.OpenForms.Cast(Of Form).ToList
+            If f.GetType.Assembly Is GetType(Seznam_Reklamace).Assembly Then f.Dispose()
+        Next
+        For Each s In Made
+            Value(s)
+        Next
+    End Sub
+
+#Region "Helpers"
+    ''' <summary>Inserts a row that Dispose removes again.</summary>
+    Private Function Insert(Table As String, Sql As String) As Integer
+        Dim ID = CInt(Value(Sql & "; SELECT SCOPE_IDENTITY()"))
+        Made.Add("DELETE FROM " & Table & " WHERE ID=" & ID)
+        Return ID
+    End Function
+
+    Private Shared Sub WaitFor(Done As Func(Of Boolean))
+        Dim Until = Now.AddSeconds(60)
+        Do Until Done() OrElse Now > Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(Done())
+    End Sub
+
+    Private Shared Sub ClickTool(Bar As UltraToolbarsManager, Key As String)
+        GetType(UltraToolbarsManager).GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Toolbar(c As Control) As UltraToolbarsManager
+        Return DirectCast(c.GetType.GetProperty("UltraToolbarsManager1", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(c), UltraToolbarsManager)
+    End Function
+
+    Private Shared Sub Click(f As Form, Name As String)
+        Find(Of Button)(f, Name).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action while a timer plays the dialogs it opens: each step runs once, in order, on the
+    ''' topmost visible form when that form is of the step's kind; message boxes are answered Yes
+    ''' and counted in Messages.
+    ''' </summary>
+    Private Shared Sub Playing(Steps As List(Of KeyValuePair(Of Type, Action(Of Form))), Messages As List(Of String), Action As Action, Done As Func(Of Boolean))
+        Dim Known = GetType(Seznam_Reklamace).Assembly
+        Using Tick As New Timer With {.Interval = 200}
+            AddHandler Tick.Tick, Sub()
+                                      Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Visible)
+                                      If f Is Nothing Then Return
+                                      If f.Modal AndAlso f.GetType.Assembly IsNot Known AndAlso f.GetType IsNot GetType(Ixleza.Partneri.UI_Seznam) Then
+                                          Dim fi = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                          Messages.Add(f.Text & ": " & If(fi Is Nothing, "", CStr(fi.GetValue(f)).Substring(0, Math.Min(300, CStr(fi.GetValue(f)).Length))) & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                          f.DialogResult = DialogResult.Yes
+                                      ElseIf Steps.Count > 0 AndAlso Steps(0).Key Is f.GetType Then
+                                          Dim s = Steps(0)
+                                          Steps.RemoveAt(0)
+                                          ' Run from the message loop, not inside this tick, so the dialogs it opens are played too.
+                                          f.BeginInvoke(Sub()
+                                                            Try
+                                                                s.Value.Invoke(f)
+                                                            Catch ex As Exception
+                                                                Messages.Add("Step " & f.GetType.Name & ": " & ex.Message)
+                                                                Steps.Clear()
+                                                            End Try
+                                                        End Sub)
+                                      End If
+                                  End Sub
+            Tick.Start()
+            Action()
+            Dim Until = Now.AddSeconds(60)
+            Do Until Done() OrElse Now > Until
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+            Tick.Stop()
+            Assert.True(Done(), "Steps left: " & Steps.Count & "; open: " & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType.Name & If(x.Visible, "", "(hidden)"))) & "; messages: " & String.Join(" | ", Messages))
+        End Using
+    End Sub
+
+    Private Shared Function KStep(Of T As Form)(Action As Action(Of T)) As KeyValuePair(Of Type, Action(Of Form))
+        Return New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) Action(DirectCast(f, T)))
+    End Function
+
+    ''' <summary>The partner picker (046's list): waits for the partner's row, selects it, OK.</summary>
+    Private Function VybratPartnera() As KeyValuePair(Of Type, Action(Of Form))
+        Dim ID = Partner
+        Return KStep(Of Ixleza.Partneri.UI_Seznam)(Sub(f)
+                                                      Dim Grid = Find(Of UltraGrid)(f, "Grd")
+                                                      ' The list loads in the background and selects its first row when done.
+                                                      Dim Bar = Toolbar(f)
+                                                      WaitFor(Function() Bar.Enabled AndAlso Grid.Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = ID))
+                                                      Grid.Selected.Rows.Clear()
+                                                      Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID).Selected = True
+                                                      Assert.Equal(ID, CInt(Grid.Selected.Rows(0).Cells("ID").Value))
+                                                      Click(f, "BtnOK")
+                                                  End Sub)
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub ReklamOdber_ReklamaceZakaznika()
+        Dim Messages As New List(Of String)
+        Dim Odmitnuto As Boolean
+        Dim Steps As New List(Of KeyValuePair(Of Type, Action(Of Form))) From {
+            VybratPartnera(),
+            KStep(Of Add_Reklamace)(Sub(f)
+                                        Find(Of Control)(f, "TxtPopisZavady").Text = "Netěsní"
+                                        ' Taking the goods in without the claimed product card: the claim is saved
+                                        ' first (answered Yes), then the intake is refused and nothing is booked.
+                                        Dim n = Messages.Count
+                                        Click(f, "btnSaveToStock")
+                                        Odmitnuto = Messages.Count = n + 2 AndAlso CInt(Value("SELECT count(*) FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", Partner)) = 0
+                                        Find(Of Core.ctlProductGroup)(f, "CtlProductGroup1").IDPodprodukt = Produkt
+                                        ' Ticking "assessed" proposes the verdict "wait for the supplier".
+                                        Find(Of CheckBox)(f, "ChkPosouzeno").Checked = True
+                                        Click(f, "BtnOK")
+                                    End Sub)}
+        Using F As New Seznam_Reklamace With {.ModuleKey = "REKLAM_ODBER"}
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Synaptic_Reklamace_Seznam)(F, "Synaptic_Reklamace_Seznam1")
+            Playing(Steps, Messages, Sub() ClickTool(Toolbar(Seznam), "Add"),
+                    Function() Steps.Count = 0 AndAlso Not Application.OpenForms.OfType(Of Add_Reklamace).Any)
+            Assert.True(Odmitnuto, String.Join(" | ", Messages))
+            Dim ID = CInt(Value("SELECT ID FROM REKLAMACE WHERE ID_Kontakt=@ID", Partner))
+            Assert.Equal(Produkt, CInt(Value("SELECT ID_Produkt FROM REKLAMACE WHERE ID=@ID", ID)))
+            Assert.Equal(4, CInt(Value("SELECT ID_Posouzeni FROM REKLAMACE WHERE ID=@ID", ID)))
+            Assert.True(IsDBNull(Value("SELECT ID_Vydejka FROM REKLAMACE WHERE ID=@ID", ID)))
+            Dim Cislo = CStr(Value("SELECT Cislo FROM REKLAMACE WHERE ID=@ID", ID) & "")
+            Assert.NotEqual("", Cislo)
+            ' Assessed, no resolution yet: the claim waits for the resolution.
+            Assert.Equal(CInt(Add_Reklamace.enums_StavReklamace.RozhodnutiReseni), CInt(Value("SELECT STAV_IDStav FROM REKLAMACE WHERE ID=@ID", ID)))
+            ClickTool(Toolbar(Seznam), "Aktualizovat")
+            Assert.Contains(Find(Of UltraGrid)(Seznam, "Grd").Rows.Cast(Of UltraGridRow), Function(r) CStr(r.Cells("Cislo").Value & "") = Cislo)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReklamDodav_SeznamUkazujeDodavatele()
+        Dim ID = Insert("REKLAMACE", "INSERT INTO REKLAMACE (Cislo, ID_Kontakt, ID_Produkt, ID_Stredisko, ID_Uzivatel, DT_Prijeti, Mnozstvi) VALUES (N'R027-1', " & Partner & ", " & Produkt & ", 1, 1, getdate(), 1)")
+        Using F As New Seznam_Reklamace With {.ModuleKey = "REKLAM_DODAV"}
+            F.Show()
+            Application.DoEvents()
+            Dim Grid = Find(Of UltraGrid)(Find(Of Synaptic_Reklamace_Seznam)(F, "Synaptic_Reklamace_Seznam1"), "Grd")
+            WaitFor(Function() Grid.Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = ID))
+            Dim Radek = Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID)
+            Assert.Equal("DOD027", CStr(Radek.Cells("Zkratka_DOD").Value & ""))
+            Assert.Equal("Zákazník 027", CStr(Radek.Cells("Odberatel_Dodavatel").Value & "").Trim)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Vracenky_ZpetnyList()
+        Dim Provozovna = Insert("SYSTEM_Kontakty", "INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, Je_Provozovna, ID_Centraly) VALUES (N'Provozovna 027', 0, 1, " & Partner & ")")
+        Dim Messages As New List(Of String)
+        Dim Steps As New List(Of KeyValuePair(Of Type, Action(Of Form))) From {
+            VybratPartnera(),
+            KStep(Of Add_Vracenka)(Sub(f)
+                                       ' The goods come back from the partner's branch.
+                                       Dim Prijemce = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(f, "cboPrijemce")
+                                       Prijemce.SelectedItem = Prijemce.Items.Cast(Of Infragistics.Win.ValueListItem).First(Function(i) CInt(i.DataValue) = Provozovna)
+                                       Find(Of Control)(f, "TxtPoznamka").Text = "Vráceno 027"
+                                       Click(f, "BtnOK")
+                                   End Sub)}
+        Using F As New Seznam_Vracenky With {.ModuleKey = "VRACENKY"}
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of ctlVratky)(F, "Synaptic_Vracenky_Seznam1")
+            Playing(Steps, Messages, Sub() ClickTool(Toolbar(Seznam), "Add"),
+                    Function() Steps.Count = 0 AndAlso Not Application.OpenForms.OfType(Of Add_Vracenka).Any)
+            Dim ID = CInt(Value("SELECT ID FROM VRACENKY WHERE ID_Kontakt=@ID", Partner))
+            Assert.NotEqual("", CStr(Value("SELECT Cislo FROM VRACENKY WHERE ID=@ID", ID) & ""))
+            Assert.Equal(Provozovna, CInt(Value("SELECT ID_Prijemce FROM VRACENKY WHERE ID=@ID", ID)))
+            Assert.Equal("Vráceno 027", CStr(Value("SELECT Poznamka FROM VRACENKY WHERE ID=@ID", ID)))
+        End Using
+    End Sub
+End Class
