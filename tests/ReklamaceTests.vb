@@ -10,7 +10,7 @@ Imports IxleZa.Reklamace
 ''' the test's own: a customer's claim entered through the claims list (REKLAM_ODBER) and its
 ''' partner picker, its goods first taken in without the product card, which the claim refuses; the
 ''' claims list as the supplier claims key opens it (REKLAM_DODAV); a return (VRACENKY) entered
-''' for the partner's branch.
+''' for the partner's branch; the claims' task settings saved with Uložit and left with Zavřít.
 ''' </summary>
 <Collection("Start")>
 Public Class ReklamaceTests
@@ -215,6 +215,30 @@ Public Class ReklamaceTests
             Assert.NotEqual("", CStr(Value("SELECT Cislo FROM VRACENKY WHERE ID=@ID", ID) & ""))
             Assert.Equal(Provozovna, CInt(Value("SELECT ID_Prijemce FROM VRACENKY WHERE ID=@ID", ID)))
             Assert.Equal("Vráceno 027", CStr(Value("SELECT Poznamka FROM VRACENKY WHERE ID=@ID", ID)))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub NastaveniUkolu_UlozitAZavrit()
+        Made.Add("UPDATE REKLAMACE_Nastaveni_Ukoly SET IDU_Prijeti_LIMIT=NULL WHERE ID=-1")
+        Dim Messages As New List(Of String)
+        ' Uložit saves the task settings and closes; Zavřít closes without saving.
+        Dim Steps As New List(Of KeyValuePair(Of Type, Action(Of Form))) From {
+            KStep(Of NastaveniUkoluRK)(Sub(f)
+                                           Find(Of Control)(f, "NM_Prijeti").Text = "5"
+                                           Click(f, "BtnOK")
+                                       End Sub),
+            KStep(Of NastaveniUkoluRK)(Sub(f)
+                                           Find(Of Control)(f, "NM_Prijeti").Text = "9"
+                                           Click(f, "BtnStorno")
+                                       End Sub)}
+        Using F As New Seznam_Reklamace With {.ModuleKey = "REKLAM_ODBER"}
+            F.Show()
+            Application.DoEvents()
+            Dim Bar = Toolbar(Find(Of Synaptic_Reklamace_Seznam)(F, "Synaptic_Reklamace_Seznam1"))
+            Playing(Steps, Messages, Sub() ClickTool(Bar, "Seting"), Function() Steps.Count = 1 AndAlso Not Application.OpenForms.OfType(Of NastaveniUkoluRK).Any)
+            Assert.Equal(5, CInt(Value("SELECT IDU_Prijeti_LIMIT FROM REKLAMACE_Nastaveni_Ukoly WHERE ID=-1")))
+            Playing(Steps, Messages, Sub() ClickTool(Bar, "Seting"), Function() Steps.Count = 0 AndAlso Not Application.OpenForms.OfType(Of NastaveniUkoluRK).Any)
+            Assert.Equal(5, CInt(Value("SELECT IDU_Prijeti_LIMIT FROM REKLAMACE_Nastaveni_Ukoly WHERE ID=-1")))
         End Using
     End Sub
 End Class
