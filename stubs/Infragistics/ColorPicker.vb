@@ -1,34 +1,34 @@
-' Stand-in for Infragistics.Win.UltraWinEditors.UltraColorPicker, written from what the project's
-' files call: a button that shows its colour and opens the Windows Forms colour dialog. Value takes
-' a Color or an ARGB number (as stored in the database) and gives the Color back.
-Imports System.ComponentModel
-
+' Stand-in for the Infragistics colour editor (Infragistics.Win.UltraWinEditors.UltraColorPicker),
+' written from what the project's files call: a text editor that holds a Color, shows its name and
+' picks another in the colour dialog on a double click. Value takes a Color or an ARGB number (as
+' stored in the database) and gives the Color back.
 Namespace Infragistics.Win.UltraWinEditors
     Public Class UltraColorPicker
-        Inherits Button
-        Implements ISupportInitialize
+        Inherits UltraTextEditor
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
+        Private iColor As Color = Color.Empty
 
         Public Event ColorChanged As EventHandler
 
-        ''' <summary>The colour picked; shown as the button's back colour.</summary>
+        Public Sub New()
+            [ReadOnly] = True
+        End Sub
+
+        ''' <summary>The colour held; its name is the editor's text.</summary>
         Public Property Color As Color
             Get
-                Return BackColor
+                Return iColor
             End Get
             Set(value As Color)
-                If value = BackColor Then Return
-                BackColor = value
-                RaiseEvent ColorChanged(Me, EventArgs.Empty)
+                Dim Zmena As Boolean = value <> iColor
+                iColor = value
+                MyBase.Text = If(value.IsEmpty, "", If(value.IsNamedColor, value.Name, ColorTranslator.ToHtml(value)))
+                If Zmena Then RaiseEvent ColorChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
         ''' <summary>The colour, set from a Color or from an ARGB number.</summary>
-        Public Property Value As Object
+        Public Overrides Property Value As Object
             Get
                 Return Color
             End Get
@@ -38,15 +38,33 @@ Namespace Infragistics.Win.UltraWinEditors
                 ElseIf value IsNot Nothing AndAlso IsNumeric(value) Then
                     Color = Color.FromArgb(CInt(value))
                 Else
-                    Color = SystemColors.Control
+                    Color = Color.Empty
                 End If
             End Set
         End Property
 
-        Protected Overrides Sub OnClick(e As EventArgs)
-            MyBase.OnClick(e)
-            Using d As New ColorDialog With {.Color = Color}
-                If d.ShowDialog(Me) = DialogResult.OK Then Color = d.Color
+        ''' <summary>The designer writes the colour as its name ("Control", "#FF8000").</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                If String.IsNullOrEmpty(value) Then
+                    Color = Color.Empty
+                Else
+                    Try
+                        Color = ColorTranslator.FromHtml(value)
+                    Catch ex As Exception
+                        Color = Color.FromName(value)
+                    End Try
+                End If
+            End Set
+        End Property
+
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            MyBase.OnDoubleClick(e)
+            Using Dlg As New ColorDialog With {.Color = iColor}
+                If Dlg.ShowDialog(Me) = DialogResult.OK Then Color = Dlg.Color
             End Using
         End Sub
     End Class

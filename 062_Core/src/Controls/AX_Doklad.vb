@@ -15,6 +15,12 @@ Public Class AX_Doklad
         VPF_CisloDokladu = Standard
         ' Jmeno, ktere uklada navrhar 039 (FrmPohyb).
         u = Standard
+        ' Jmena, ktera uklada navrhar 027.
+        None = Standard
+        SmallSelf = Standard
+        Med = Standard
+        Doklad = Standard
+        Rekodilac = Standard
     End Enum
 
     Friend WithEvents LblDoklad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

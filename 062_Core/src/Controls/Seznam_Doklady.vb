@@ -10,6 +10,8 @@ Public Class Seznam_Doklady
         PouzeTahleFirma = 1
         ''' <summary>Doklady, v nichz je partner odberatelem: doklady tehle firmy.</summary>
         Odberatel = PouzeTahleFirma
+        ''' <summary>Hledany typ kontaktu (027 Res_Dobropis): doklady tohoto kontaktu.</summary>
+        HledanyTypKotaktu = PouzeTahleFirma
     End Enum
 
     Public WithEvents Grd As New Core.IxleZaGrid With {.Dock = DockStyle.Fill}

@@ -1,12 +1,10 @@
 Namespace NETCore.Reklamace
 ''' <summary>
-''' Rozhrani reklamaci, ktere implementuje cast Reklamace (027, PCLReklamace) a ktere
-''' Reklamace.SetNew pri startu prevezme.
+''' Reklamace, jak ji otevira modul reklamaci (027 PCLReklamace): nova reklamace pro vybraneho
+''' partnera (Add) a otevreni existujici (Open).
 ''' </summary>
 Public Interface IxlezaInterface_Reklamace
-    ''' <summary>Zalozi reklamaci; vraci jeji ID.</summary>
     Function Add() As Integer
-    ''' <summary>Otevre reklamaci.</summary>
-    Sub Open(ByVal ID As Integer)
+    Sub Open(ID As Integer)
 End Interface
 End Namespace

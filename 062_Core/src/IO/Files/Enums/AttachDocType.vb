@@ -45,5 +45,12 @@ Public Enum AttachDocType
     ObchodniPripadFile = 51
     ''' <summary>Druh neurcen (karta majetku ho nastavi v Nacist).</summary>
     UNSPECIFIEDDOCTYPE = -1
+    ''' <summary>Bez typu (navrhar 027).</summary>
+    Unknown = 0
+    Unknow = 0
+    ''' <summary>Reklamace (REKLAMACE), zpetny list (VRACENKY) a jeho polozka.</summary>
+    Reklamace = 27
+    ZpetnyList = 28
+    adt_Vraceny_polozka = 29
 End Enum
 End Namespace

@@ -31,5 +31,8 @@ Public Enum DocumentType
     IncomeSaleDoc = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_PokladniPrijmovy
     IncomeSaleInvoice = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_PokladniPrijmovy
     D11_9 = Core.[Shared].DocumentSeries.Enums.DocumentType.doklad_PokladniVydajovy
+    ''' <summary>Reklamace a zpetne listy (027).</summary>
+    Reklamace = 270001
+    ZpetnyList = 270002
 End Enum
 End Namespace

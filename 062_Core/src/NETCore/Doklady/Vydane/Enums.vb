@@ -36,6 +36,10 @@ Namespace NETCore.Doklady.Vydane.Enums
         ApplikacniList = 5
         Factoring = 15559
         dobropisc = 8
+        ' Dobropisy, jak je jmenuje 027.
+        Dobropisovy = 8
+        Dobropis_Vydany = 8
+        Prijata_faktura = 1
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
@@ -57,12 +61,16 @@ Namespace NETCore.Doklady.Vydane.Enums
         Manual = 2
         S_DPH = sDani
         Bez_DPH = bezDani
+        S_Dani = sDani
+        Bez_Dane = bezDani
     End Enum
 
     Public Enum VychoziTiskopisy
         AB_DodaciList = 1
+        Tisk_Zpětného_listu_Rekl = 27
     End Enum
 
+    ''' <summary>Ceny dokladu (DOKLADY.TypCeny): s dani nebo bez dane.</summary>
     ''' <summary>Typy položek dokladů (DOKLADY_Polozky.ID_Typ, DOKLADY_Polozky_Typy).</summary>
     Public Enum TypPolozky
         Zbozi = 1

@@ -32,5 +32,9 @@ Public Enum UserTypes
     Osoba = All
     ''' <summary>Uzivatele programu (vsechny osoby), jako All.</summary>
     InternalUser = All
+    ''' <summary>Vsichni zamestnanci, jako Employee.</summary>
+    AllEmployees = Employee
+    ''' <summary>Podpora (zpetne listy 027): zamestnanci, jako Employee.</summary>
+    Support = Employee
 End Enum
 End Namespace

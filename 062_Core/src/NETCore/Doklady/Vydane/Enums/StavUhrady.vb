@@ -11,5 +11,6 @@ Public Enum StavUhrady
     ''' <summary>Jen uhrazene (DOKLADY.Je_Uhrazeno 1).</summary>
     Uhrazeno = 1
     Uhrazeny = 1
+    Vsechny = Vse
 End Enum
 End Namespace
