@@ -114,5 +114,33 @@ Public Class Skupina
             NETCore.Database.Close(Cmd)
         End Try
     End Function
+
+    ''' <summary>Skupina je archivovana (SKLAD_Produkty.Archivace = 1).</summary>
+    Public Shared ReadOnly Property Archived(ByVal IDSkupina As Integer) As Boolean
+        Get
+            Return Val(Hodnota("isnull(Archivace,0)", IDSkupina) & "") = 1
+        End Get
+    End Property
+
+    ''' <summary>Archivuje skupinu (SKLAD_Produkty.Archivace = 1).</summary>
+    Public Shared Sub Archivovat(ByVal IDSkupina As Integer)
+        NastavitArchivaci(IDSkupina, 1)
+    End Sub
+
+    ''' <summary>Vrati skupinu z archivu (SKLAD_Produkty.Archivace = 0).</summary>
+    Public Shared Sub Aktivovat(ByVal IDSkupina As Integer)
+        NastavitArchivaci(IDSkupina, 0)
+    End Sub
+
+    Private Shared Sub NastavitArchivaci(ByVal IDSkupina As Integer, ByVal Archivace As Integer)
+        Dim Cmd As New SqlCommand("UPDATE SKLAD_Produkty SET Archivace=@Archivace WHERE ID=@ID", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@Archivace", Archivace)
+            Cmd.Parameters.AddWithValue("@ID", IDSkupina)
+            Cmd.ExecuteNonQuery()
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Sub
 End Class
 End Namespace

@@ -32,6 +32,10 @@ Public Class LocalProcess
     Public Event DataSetLoaded(ByVal ds As DataSet)
     ''' <summary>Proces se spustil nebo skoncil (IsWorking).</summary>
     Public Event ProcessStateChanged(ByVal p As LocalProcess)
+    ''' <summary>Vysledek prikazu (Command) typu DataTable.</summary>
+    Public Event DataTableLoaded(ByVal dt As DataTable)
+    ''' <summary>Proces byl zrusen (Cancel) a skoncil.</summary>
+    Public Event CancelationFinished()
 
     Private WithEvents bw As New BackgroundWorker With {.WorkerReportsProgress = True, .WorkerSupportsCancellation = True}
 
@@ -92,7 +96,7 @@ Public Class LocalProcess
     End Sub
 
     Private Sub bw_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles bw.DoWork
-        If Trim(Command & "").Length > 0 AndAlso (ResultType And (ResultTypes.DataSet Or ResultTypes.Recordset)) <> 0 Then
+        If Trim(Command & "").Length > 0 AndAlso (ResultType And (ResultTypes.DataSet Or ResultTypes.Recordset Or ResultTypes.DataTable)) <> 0 Then
             ' Prikaz bezi na vlastnim spojeni; prubeh 0 a 100 ohranicuje cekani na server.
             bw.ReportProgress(0)
             Dim ds As New DataSet
@@ -102,6 +106,7 @@ Public Class LocalProcess
             End Using
             bw.ReportProgress(100)
             e.Result = ds
+            If ResultType = ResultTypes.DataTable Then e.Result = ds.Tables(0)
         End If
         RaiseEvent DoWork(Me, e)
         If bw.CancellationPending Then e.Cancel = True
@@ -116,9 +121,11 @@ Public Class LocalProcess
             NETCore.UI.ErrorHandler.HandleErr(e.Error, System.Reflection.MethodBase.GetCurrentMethod())
             RaiseEvent JustDoWorkCompleted(Nothing, True)
         ElseIf e.Cancelled Then
+            RaiseEvent CancelationFinished()
             RaiseEvent JustDoWorkCompleted(Nothing, True)
         Else
             If TypeOf e.Result Is DataSet Then RaiseEvent DataSetLoaded(CType(e.Result, DataSet))
+            If TypeOf e.Result Is DataTable Then RaiseEvent DataTableLoaded(CType(e.Result, DataTable))
             RaiseEvent JustDoWorkCompleted(e.Result, False)
         End If
         RaiseEvent AsyncOperationEnd()
