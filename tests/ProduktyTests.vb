@@ -3,7 +3,8 @@ Imports Core.Login.Enums
 
 ''' <summary>
 ''' 022 Produkty's jobs through its own screens on the SQL Server stand-in: the archiving of
-''' product groups from a file (tool tools_Archivace), both ways.
+''' product groups from a file (tool tools_Archivace), both ways, the import of the groups'
+''' identifiers (Import_Identif) and the correction of their codes and brands (ImportOprava).
 ''' </summary>
 <Collection("Start")>
 Public Class ProduktyTests
@@ -25,23 +26,36 @@ Public Class ProduktyTests
         Return CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, Archivace) VALUES ('" & Kod & "', 'TB022', " & Archivace & "); SELECT SCOPE_IDENTITY()"))
     End Function
 
-    ''' <summary>Runs the import of the file's rows (Skupina;Znacka) in the given mode.</summary>
-    Private Sub Importovat(Radky As String, Archivovat As Boolean)
-        System.IO.File.WriteAllText(Soubor, "Skupina;Znacka" & vbCrLf & Radky, Text.Encoding.UTF8)
-        Using F As New IxleZa.Produkty.Import_Archivace
+    ''' <summary>
+    ''' Runs the import form F on the file Radky (first line the header): each combo of Sloupce
+    ''' ("combo:column") is set to the file's column, each check box or option of Zatrhnout checked.
+    ''' </summary>
+    Private Sub Importovat(F As Form, Radky As String, Sloupce As String(), ParamArray Zatrhnout As String())
+        System.IO.File.WriteAllText(Soubor, Radky, Text.Encoding.UTF8)
+        Using F
             F.Show()
             Find(Of Core.ctlDataSource)(F, "CtlDataSource1").SelectDataFile(Soubor, "", Core.ctlDataSource.ImportType.CSV)
-            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cbo_Znacka").SelectedIndex = 1
-            Find(Of RadioButton)(F, If(Archivovat, "optArchivace", "optAktivace")).Checked = True
+            For Each m In Sloupce
+                Dim Combo = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, m.Split(":"c)(0))
+                Combo.SelectedIndex = Combo.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) i.DisplayText = m.Split(":"c)(1))
+            Next
+            For Each c In Zatrhnout
+                Dim Volba = Find(Of Control)(F, c)
+                If TypeOf Volba Is RadioButton Then DirectCast(Volba, RadioButton).Checked = True Else DirectCast(Volba, CheckBox).Checked = True
+            Next
             Find(Of Button)(F, "BtnStart").PerformClick()
         End Using
+    End Sub
+
+    Private Sub Archivace(Radky As String, Archivovat As Boolean)
+        Importovat(New IxleZa.Produkty.Import_Archivace, "Skupina;Znacka" & vbCrLf & Radky, {"cbo_Znacka:Znacka"}, If(Archivovat, "optArchivace", "optAktivace"))
     End Sub
 
     <Fact>
     Public Sub ToolsArchivace_GroupsInFileArchived()
         Dim A = Skupina("T022A", 0), B = Skupina("T022B", 0)
         ' The second row names a group that does not exist: it is skipped.
-        Importovat("T022A;TB022" & vbCrLf & "T022X;TB022" & vbCrLf, True)
+        Archivace("T022A;TB022" & vbCrLf & "T022X;TB022" & vbCrLf, True)
         Assert.Equal(1, CInt(Value("SELECT Archivace FROM SKLAD_Produkty WHERE ID=" & A)))
         Assert.Equal(0, CInt(Value("SELECT Archivace FROM SKLAD_Produkty WHERE ID=" & B)))
     End Sub
@@ -50,8 +64,28 @@ Public Class ProduktyTests
     Public Sub ToolsArchivace_ActivationReturnsGroupOnlyWithItsBrand()
         Dim A = Skupina("T022A", 1), B = Skupina("T022B", 1)
         ' A group is found by its code together with its brand; B's row names another brand.
-        Importovat("T022A;TB022" & vbCrLf & "T022B;XX" & vbCrLf, False)
+        Archivace("T022A;TB022" & vbCrLf & "T022B;XX" & vbCrLf, False)
         Assert.Equal(0, CInt(Value("SELECT Archivace FROM SKLAD_Produkty WHERE ID=" & A)))
         Assert.Equal(1, CInt(Value("SELECT Archivace FROM SKLAD_Produkty WHERE ID=" & B)))
+    End Sub
+
+    <Fact>
+    Public Sub ImportIdentif_ChosenIdentifiersWritten()
+        Dim A = Skupina("T022A", 0)
+        Value("UPDATE SKLAD_Produkty SET IdentB='B0' WHERE ID=" & A)
+        ' Identifier B stays on <neimportovat>: the group keeps its B.
+        Importovat(New IxleZa.Produkty.Import_Identifikator, "Cislo;Vyrobce;A;B;C" & vbCrLf & "T022A;TB022;A1;B1;C1" & vbCrLf,
+                   {"cbo_Vyrobce:Vyrobce", "cbo_IdentA:A", "cbo_IdentC:C"})
+        Assert.Equal("A1|B0|C1", CStr(Value("SELECT IdentA + '|' + IdentB + '|' + IdentC FROM SKLAD_Produkty WHERE ID=" & A)))
+    End Sub
+
+    <Fact>
+    Public Sub ImportOprava_CodeAndBrandCorrectedUnlessTaken()
+        Dim A = Skupina("T022A", 0), B = Skupina("T022B", 0), C = Skupina("T022C", 0)
+        ' Duplicates refused: A gets a free code, C's new code and brand are B's and C stays.
+        Importovat(New IxleZa.Produkty.Import_OpravaProduktu, "Cislo;Znacka;Nove;NovaZnacka" & vbCrLf & "T022A;TB022;T022N;TB022N" & vbCrLf & "T022C;TB022;T022B;TB022" & vbCrLf,
+                   {"cbo_Vyrobce:Znacka", "cbo_CisloSkupiny_Nove:Nove", "cbo_Vyrobce_Novy:NovaZnacka"}, "chkNepovolitZdvojeni")
+        Assert.Equal("T022N|TB022N", CStr(Value("SELECT Kod_Zbozi + '|' + TecDoc_BrandName FROM SKLAD_Produkty WHERE ID=" & A)))
+        Assert.Equal("T022C|TB022", CStr(Value("SELECT Kod_Zbozi + '|' + TecDoc_BrandName FROM SKLAD_Produkty WHERE ID=" & C)))
     End Sub
 End Class

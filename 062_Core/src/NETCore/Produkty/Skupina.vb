@@ -142,5 +142,71 @@ Public Class Skupina
             NETCore.Database.Close(Cmd)
         End Try
     End Sub
+
+    ''' <summary>ID skupiny s kodem a znackou mimo skupinu BezIDSkupiny; -1 kdyz neni.</summary>
+    Public Shared Function GetID(ByVal KodSkupiny As String, ByVal Znacka As String, ByVal BezIDSkupiny As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod AND isnull(TecDoc_BrandName,'')=@Znacka AND ID<>@ID ORDER BY ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Kod", Trim(KodSkupiny & ""))
+            cm.Parameters.AddWithValue("@Znacka", Trim(Znacka & ""))
+            cm.Parameters.AddWithValue("@ID", BezIDSkupiny)
+            Dim o As Object = cm.ExecuteScalar
+            If o Is Nothing OrElse IsDBNull(o) Then Return -1
+            Return CInt(o)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Datum vzniku skupiny (SKLAD_Produkty.DatumVzniku).</summary>
+    Public Shared Property DatumVzniku(ByVal IDSkupina As Integer) As Date
+        Get
+            Dim o As Object = Hodnota("DatumVzniku", IDSkupina)
+            If o Is Nothing OrElse IsDBNull(o) Then Return Date.MinValue
+            Return CDate(o)
+        End Get
+        Set(ByVal value As Date)
+            Zapsat("DatumVzniku", IDSkupina, value)
+        End Set
+    End Property
+
+    ''' <summary>Identifikatory skupiny A, B a C (SKLAD_Produkty.IdentA, IdentB, IdentC).</summary>
+    Public Shared Property IdentA(ByVal IDSkupina As Integer) As String
+        Get
+            Return Hodnota("IdentA", IDSkupina) & ""
+        End Get
+        Set(ByVal value As String)
+            Zapsat("IdentA", IDSkupina, value)
+        End Set
+    End Property
+
+    Public Shared Property IdentB(ByVal IDSkupina As Integer) As String
+        Get
+            Return Hodnota("IdentB", IDSkupina) & ""
+        End Get
+        Set(ByVal value As String)
+            Zapsat("IdentB", IDSkupina, value)
+        End Set
+    End Property
+
+    Public Shared Property IdentC(ByVal IDSkupina As Integer) As String
+        Get
+            Return Hodnota("IdentC", IDSkupina) & ""
+        End Get
+        Set(ByVal value As String)
+            Zapsat("IdentC", IDSkupina, value)
+        End Set
+    End Property
+
+    Private Shared Sub Zapsat(ByVal Sloupec As String, ByVal IDSkupina As Integer, ByVal value As Object)
+        Dim Cmd As New SqlCommand("UPDATE SKLAD_Produkty SET " & Sloupec & "=@Hodnota WHERE ID=@ID", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@Hodnota", value)
+            Cmd.Parameters.AddWithValue("@ID", IDSkupina)
+            Cmd.ExecuteNonQuery()
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Sub
 End Class
 End Namespace
