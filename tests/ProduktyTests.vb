@@ -4,7 +4,8 @@ Imports Core.Login.Enums
 ''' <summary>
 ''' 022 Produkty's jobs through its own screens on the SQL Server stand-in: the archiving of
 ''' product groups from a file (tool tools_Archivace), both ways, the import of the groups'
-''' identifiers (Import_Identif) and the correction of their codes and brands (ImportOprava).
+''' identifiers (Import_Identif), the correction of their codes and brands (ImportOprava) and the
+''' import of the warehouse structure (ImportStrukturaSkladu).
 ''' </summary>
 <Collection("Start")>
 Public Class ProduktyTests
@@ -19,6 +20,9 @@ Public Class ProduktyTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022%'")
+        For Each t In {"SKLAD_CIS_Nazvy", "SKLAD_CIS_Sortimenty", "SKLAD_CIS_ProduktoveSkupiny"}
+            Value("DELETE FROM " & t & " WHERE Nazev LIKE 'T022%'")
+        Next
         System.IO.File.Delete(Soubor)
     End Sub
 
@@ -87,5 +91,15 @@ Public Class ProduktyTests
                    {"cbo_Vyrobce:Znacka", "cbo_CisloSkupiny_Nove:Nove", "cbo_Vyrobce_Novy:NovaZnacka"}, "chkNepovolitZdvojeni")
         Assert.Equal("T022N|TB022N", CStr(Value("SELECT Kod_Zbozi + '|' + TecDoc_BrandName FROM SKLAD_Produkty WHERE ID=" & A)))
         Assert.Equal("T022C|TB022", CStr(Value("SELECT Kod_Zbozi + '|' + TecDoc_BrandName FROM SKLAD_Produkty WHERE ID=" & C)))
+    End Sub
+
+    <Fact>
+    Public Sub ImportStrukturaSkladu_LevelsFoundOrAdded()
+        ' The second row repeats the group and subgroup: only a new assortment and name are added.
+        Importovat(New IxleZa.Produkty.Import_Struktura, "Skupina;Podskupina;Sortiment;Nazev" & vbCrLf & "T022 Sk;T022 Pod;T022 Sort;T022 Nazev" & vbCrLf & "T022 Sk;T022 Pod;T022 Sort2;T022 Nazev2" & vbCrLf,
+                   {"cbo_Podskupina:Podskupina", "cbo_Sortiment:Sortiment", "cbo_Nazev:Nazev"})
+        Assert.Equal(2, CInt(Value("SELECT COUNT(*) FROM SKLAD_CIS_ProduktoveSkupiny WHERE Nazev LIKE 'T022%'")))
+        Assert.Equal("T022 Sk|T022 Pod|T022 Sort2", CStr(Value("SELECT G.Nazev + '|' + P.Nazev + '|' + S.Nazev FROM SKLAD_CIS_Nazvy N JOIN SKLAD_CIS_Sortimenty S ON S.ID=N.ID_Sortiment " &
+            "JOIN SKLAD_CIS_ProduktoveSkupiny P ON P.ID=S.ID_Skupina AND P.ID_Level=2 JOIN SKLAD_CIS_ProduktoveSkupiny G ON G.ID=P.ID_Parent AND G.ID_Level=1 WHERE N.Nazev='T022 Nazev2'")))
     End Sub
 End Class
