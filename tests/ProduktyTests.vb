@@ -1,0 +1,105 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+
+''' <summary>
+''' 022 Produkty's jobs through its own screens on the SQL Server stand-in: the archiving of
+''' product groups from a file (tool tools_Archivace), both ways, the import of the groups'
+''' identifiers (Import_Identif), the correction of their codes and brands (ImportOprava) and the
+''' import of the warehouse structure (ImportStrukturaSkladu).
+''' </summary>
+<Collection("Start")>
+Public Class ProduktyTests
+    Implements IDisposable
+
+    Private ReadOnly Soubor As String = System.IO.Path.Combine(System.IO.Path.GetTempPath, "archivace022.csv")
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022%'")
+        For Each t In {"SKLAD_CIS_Nazvy", "SKLAD_CIS_Sortimenty", "SKLAD_CIS_ProduktoveSkupiny"}
+            Value("DELETE FROM " & t & " WHERE Nazev LIKE 'T022%'")
+        Next
+        System.IO.File.Delete(Soubor)
+    End Sub
+
+    Private Shared Function Skupina(Kod As String, Archivace As Integer) As Integer
+        Return CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, Archivace) VALUES ('" & Kod & "', 'TB022', " & Archivace & "); SELECT SCOPE_IDENTITY()"))
+    End Function
+
+    ''' <summary>
+    ''' Runs the import form F on the file Radky (first line the header): each combo of Sloupce
+    ''' ("combo:column") is set to the file's column, each check box or option of Zatrhnout checked.
+    ''' </summary>
+    Private Sub Importovat(F As Form, Radky As String, Sloupce As String(), ParamArray Zatrhnout As String())
+        System.IO.File.WriteAllText(Soubor, Radky, Text.Encoding.UTF8)
+        Using F
+            F.Show()
+            Find(Of Core.ctlDataSource)(F, "CtlDataSource1").SelectDataFile(Soubor, "", Core.ctlDataSource.ImportType.CSV)
+            For Each m In Sloupce
+                Dim Combo = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, m.Split(":"c)(0))
+                Combo.SelectedIndex = Combo.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) i.DisplayText = m.Split(":"c)(1))
+            Next
+            For Each c In Zatrhnout
+                Dim Volba = Find(Of Control)(F, c)
+                If TypeOf Volba Is RadioButton Then DirectCast(Volba, RadioButton).Checked = True Else DirectCast(Volba, CheckBox).Checked = True
+            Next
+            Find(Of Button)(F, "BtnStart").PerformClick()
+        End Using
+    End Sub
+
+    Private Sub Archivace(Radky As String, Archivovat As Boolean)
+        Importovat(New IxleZa.Produkty.Import_Archivace, "Skupina;Znacka" & vbCrLf & Radky, {"cbo_Znacka:Znacka"}, If(Archivovat, "optArchivace", "optAktivace"))
+    End Sub
+
+    <Fact>
+    Public Sub ToolsArchivace_GroupsInFileArchived()
+        Dim A = Skupina("T022A", 0), B = Skupina("T022B", 0)
+        ' The second row names a group that does not exist: it is skipped.
+        Archivace("T022A;TB022" & vbCrLf & "T022X;TB022" & vbCrLf, True)
+        Assert.Equal(1, CInt(Value("SELECT Archivace FROM SKLAD_Produkty WHERE ID=" & A)))
+        Assert.Equal(0, CInt(Value("SELECT Archivace FROM SKLAD_Produkty WHERE ID=" & B)))
+    End Sub
+
+    <Fact>
+    Public Sub ToolsArchivace_ActivationReturnsGroupOnlyWithItsBrand()
+        Dim A = Skupina("T022A", 1), B = Skupina("T022B", 1)
+        ' A group is found by its code together with its brand; B's row names another brand.
+        Archivace("T022A;TB022" & vbCrLf & "T022B;XX" & vbCrLf, False)
+        Assert.Equal(0, CInt(Value("SELECT Archivace FROM SKLAD_Produkty WHERE ID=" & A)))
+        Assert.Equal(1, CInt(Value("SELECT Archivace FROM SKLAD_Produkty WHERE ID=" & B)))
+    End Sub
+
+    <Fact>
+    Public Sub ImportIdentif_ChosenIdentifiersWritten()
+        Dim A = Skupina("T022A", 0)
+        Value("UPDATE SKLAD_Produkty SET IdentB='B0' WHERE ID=" & A)
+        ' Identifier B stays on <neimportovat>: the group keeps its B.
+        Importovat(New IxleZa.Produkty.Import_Identifikator, "Cislo;Vyrobce;A;B;C" & vbCrLf & "T022A;TB022;A1;B1;C1" & vbCrLf,
+                   {"cbo_Vyrobce:Vyrobce", "cbo_IdentA:A", "cbo_IdentC:C"})
+        Assert.Equal("A1|B0|C1", CStr(Value("SELECT IdentA + '|' + IdentB + '|' + IdentC FROM SKLAD_Produkty WHERE ID=" & A)))
+    End Sub
+
+    <Fact>
+    Public Sub ImportOprava_CodeAndBrandCorrectedUnlessTaken()
+        Dim A = Skupina("T022A", 0), B = Skupina("T022B", 0), C = Skupina("T022C", 0)
+        ' Duplicates refused: A gets a free code, C's new code and brand are B's and C stays.
+        Importovat(New IxleZa.Produkty.Import_OpravaProduktu, "Cislo;Znacka;Nove;NovaZnacka" & vbCrLf & "T022A;TB022;T022N;TB022N" & vbCrLf & "T022C;TB022;T022B;TB022" & vbCrLf,
+                   {"cbo_Vyrobce:Znacka", "cbo_CisloSkupiny_Nove:Nove", "cbo_Vyrobce_Novy:NovaZnacka"}, "chkNepovolitZdvojeni")
+        Assert.Equal("T022N|TB022N", CStr(Value("SELECT Kod_Zbozi + '|' + TecDoc_BrandName FROM SKLAD_Produkty WHERE ID=" & A)))
+        Assert.Equal("T022C|TB022", CStr(Value("SELECT Kod_Zbozi + '|' + TecDoc_BrandName FROM SKLAD_Produkty WHERE ID=" & C)))
+    End Sub
+
+    <Fact>
+    Public Sub ImportStrukturaSkladu_LevelsFoundOrAdded()
+        ' The second row repeats the group and subgroup: only a new assortment and name are added.
+        Importovat(New IxleZa.Produkty.Import_Struktura, "Skupina;Podskupina;Sortiment;Nazev" & vbCrLf & "T022 Sk;T022 Pod;T022 Sort;T022 Nazev" & vbCrLf & "T022 Sk;T022 Pod;T022 Sort2;T022 Nazev2" & vbCrLf,
+                   {"cbo_Podskupina:Podskupina", "cbo_Sortiment:Sortiment", "cbo_Nazev:Nazev"})
+        Assert.Equal(2, CInt(Value("SELECT COUNT(*) FROM SKLAD_CIS_ProduktoveSkupiny WHERE Nazev LIKE 'T022%'")))
+        Assert.Equal("T022 Sk|T022 Pod|T022 Sort2", CStr(Value("SELECT G.Nazev + '|' + P.Nazev + '|' + S.Nazev FROM SKLAD_CIS_Nazvy N JOIN SKLAD_CIS_Sortimenty S ON S.ID=N.ID_Sortiment " &
+            "JOIN SKLAD_CIS_ProduktoveSkupiny P ON P.ID=S.ID_Skupina AND P.ID_Level=2 JOIN SKLAD_CIS_ProduktoveSkupiny G ON G.ID=P.ID_Parent AND G.ID_Level=1 WHERE N.Nazev='T022 Nazev2'")))
+    End Sub
+End Class
