@@ -7,3 +7,18 @@ CREATE TABLE PRINT_vazebni_tabulka (
     ID_Doklad int NULL
 )
 GO
+
+-- 052 Vydej: the role flag that narrows the issued-document and delivery-note lists to the
+-- user's own partners (Core User.ViewOwnPartnerInformations).
+ALTER TABLE UZIVATELE_Role ADD
+    ViewOwnPartnerInformations int NULL
+GO
+
+-- 052 Vydej: the delivery note's orderer and print record (Core Warehouse.Vydejka IDObjednatel,
+-- Tisknuto; ctlVydejky's list reads Printed, Printed_Date, Printed_IDUzivatel).
+ALTER TABLE DOKLADY_Prijemky ADD
+    ID_Objednatel int NULL,
+    Printed int NULL,
+    Printed_Date datetime NULL,
+    Printed_IDUzivatel int NULL
+GO

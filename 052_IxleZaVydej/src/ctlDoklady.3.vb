@@ -1,5 +1,5 @@
 Imports Core.NETCore.UI.ErrorHandler
-Imports Core.NETCore.Translator
+Imports Core.Translator
 Imports Core.NETCore.UserInterface
 Imports Core.IxleZaGrid
 Imports Core.IxleZa

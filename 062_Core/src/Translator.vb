@@ -90,4 +90,20 @@ Public Class Translator
         Return TSQLPayments(Vyraz, [Alias])
     End Function
 
+    ''' <summary>SQL vyraz: nazev obdobi fakturace (Periody.UI: 1 den az 6 rok) hodnoty Vyraz, jinak Jinak, pojmenovany Alias.</summary>
+    Public Shared Function TSQLPeriodInvoicingName(ByVal Vyraz As String, ByVal [Alias] As String, ByVal Jinak As String) As String
+        Dim nazvy() As String = {"Den", "Týden", "Měsíc", "Čtvrtletí", "Pololetí", "Rok"}
+        Dim q As String = "CASE " & Vyraz
+        For i As Integer = 0 To nazvy.Length - 1
+            q &= " WHEN " & (i + 1) & " THEN N'" & Ixleza.Controls.TSaver.TranslateObject(nazvy(i)) & "'"
+        Next
+        Return q & " ELSE " & Jinak & " END AS [" & [Alias] & "]"
+    End Function
+
+    ''' <summary>SQL vyraz: stav potvrzeni vydejky zakaznikem (DOKLADY_Prijemky.IDCustomerConfirmation),
+    ''' pojmenovany Alias. Nazvy stavu nejsou nikde ve stromu, proto jde o cislo stavu (0 nepotvrzeno).</summary>
+    Public Shared Function TSQLDeliveryNoteCustomerConfirmStates(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return "isnull(" & Vyraz & ",0) AS [" & [Alias] & "]"
+    End Function
+
 End Class

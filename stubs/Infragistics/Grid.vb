@@ -543,13 +543,14 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class ColumnHeader
+        Inherits HeaderBase
         Public Property Tag As Object
         Public Property Selected As Boolean
         Public Property CheckBoxVisibility As HeaderCheckBoxVisibility
         Public Property CheckBoxSynchronization As HeaderCheckBoxSynchronization
         Friend Column_ As UltraGridColumn
         Private _caption As String
-        Public Property Caption As String
+        Public Overrides Property Caption As String
             Get
                 Return If(_caption, If(Column_ Is Nothing, "", Column_.Key))
             End Get

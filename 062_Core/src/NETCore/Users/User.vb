@@ -238,6 +238,9 @@ Public Class User
         ''' <summary>Doklady (zapocty ...).</summary>
         Doklady = 12
         Factoring = 13
+        ''' <summary>Vydane doklady (052 ctlDoklady) a vydejky (052 ctlVydejky).</summary>
+        Dobropisy = 14
+        SKL_Vydejky = 15
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -321,6 +324,20 @@ Public Class User
         oprStrediskoPripojene = VlastniStrediskoAPripojene
         oprMesicAktualni = VlastniStrediskoUzivatele
         oprMesicStrediskoPripojene = VlastniStrediskoUzivateleAPripojene
+        ' Tytez volby, jak je jmenuji vydane doklady (052 ctlDoklady).
+        VsechnaStrediska = Plny_pristup
+        VlastniPartneri = VlastniKontakty
+        AktualniStredisko = VlastniStredisko
+        AktualniStrediskoSPripojenymi = VlastniStrediskoAPripojene
+        StrediskoUzivatele = VlastniStrediskoUzivatele
+        StrediskoUzivateleSPripojenymi = VlastniStrediskoUzivateleAPripojene
+        ' Volby vydejek (052 ctlVydejky): vse, jen sklad relace, jen vlastni odberatele, vlastni
+        ' odberatele skladu relace, nic (jen sklad relace).
+        AllAll = Plny_pristup
+        AllThisSklad = Omezene_jen_sklady
+        AllMyClients = Omezene_jen_vlastni
+        AllMyClientsThisSklad = Omezeni_vlastni_nebo_sklad
+        No = Zakazano
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>
@@ -351,6 +368,17 @@ Public Class User
             Dim v As Object = cm.ExecuteScalar
             If v Is Nothing OrElse IsDBNull(v) Then Return RoleSectionOption.Plny_pristup
             Return CType(CInt(v), RoleSectionOption)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Vidi uzivatel jen informace svych partneru (UZIVATELE_Role.ViewOwnPartnerInformations); bez role ne.</summary>
+    Public Shared Function ViewOwnPartnerInformations(ByVal IDUser As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT isnull(R.ViewOwnPartnerInformations,0) FROM UZIVATELE_Role R INNER JOIN UZIVATELE U ON U.ID_Role=R.ID WHERE U.ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDUser)
+            Return Val(cm.ExecuteScalar & "") <> 0
         Finally
             Database.Close(cm)
         End Try

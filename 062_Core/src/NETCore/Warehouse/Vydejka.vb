@@ -84,5 +84,86 @@ Public Class Vydejka
             Core.NETCore.Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>Odberatel vydejky (DOKLADY_Prijemky.ID_Dodavatel, u vydejky odberatel); bez nej -1.</summary>
+    Public Shared Property IDOdberatel(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_Dodavatel", -1)))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_Dodavatel", value)
+        End Set
+    End Property
+
+    ''' <summary>Objednatel vydejky (DOKLADY_Prijemky.ID_Objednatel); bez nej -1.</summary>
+    Public Shared Property IDObjednatel(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_Objednatel", -1)))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_Objednatel", value)
+        End Set
+    End Property
+
+    ''' <summary>Prijemce vydejky (DOKLADY_Prijemky.ID_Prijemce); bez nej -1.</summary>
+    Public Shared Property IDPrijemce(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_Prijemce", -1)))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_Prijemce", value)
+        End Set
+    End Property
+
+    ''' <summary>Doprava vydejky (DOKLADY_Prijemky.ID_Doprava); bez ni -1.</summary>
+    Public Shared Property IDDoprava(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_Doprava", -1)))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_Doprava", value)
+        End Set
+    End Property
+
+    ''' <summary>Vytistena vydejka (DOKLADY_Prijemky.Printed = 1); zapis True zaznamena i kdy a kdo tiskl.</summary>
+    Public Shared Property Tisknuto(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Sloupec(ID, "Printed", 0)) = 1
+        End Get
+        Set(ByVal value As Boolean)
+            Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET Printed=@P, Printed_Date=CASE WHEN @P=1 THEN GetDate() ELSE Printed_Date END, Printed_IDUzivatel=CASE WHEN @P=1 THEN @U ELSE Printed_IDUzivatel END WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@P", If(value, 1, 0))
+                cm.Parameters.AddWithValue("@U", CurrentConnection.mdCurrent.User.ID)
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
+
+    ''' <summary>Hodnota sloupce Nazev vydejky ID (nazev jen z clenu teto tridy); bez hodnoty Vychozi.</summary>
+    Private Shared Function Sloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Vychozi As Object) As Object
+        Dim cm As New SqlCommand("SELECT " & Nazev & " FROM DOKLADY_Prijemky WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Dim r As Object = cm.ExecuteScalar
+            Return If(r Is Nothing OrElse IsDBNull(r), Vychozi, r)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Private Shared Sub ZapsatSloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Hodnota As Object)
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET " & Nazev & "=@H WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@H", Hodnota)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
 End Class
 End Namespace

@@ -13,5 +13,9 @@ Public Enum EventsPrivate
     SystemEventsTabChanged = 7
     ''' <summary>Zmena nakupnich dokladu (zapocty ...).</summary>
     Refresh_Doklady_Nakupni = 8
+    ''' <summary>Zmena vydejky (052 ctlVydejky nacte seznam znovu).</summary>
+    DeliveryNote_Changed = 9
+    ''' <summary>Zmena databaze (052 ctlDoklady nacte seznam znovu).</summary>
+    DatabaseChanged = 10
 End Enum
 End Namespace
