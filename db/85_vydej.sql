@@ -22,3 +22,12 @@ ALTER TABLE DOKLADY_Prijemky ADD
     Printed_Date datetime NULL,
     Printed_IDUzivatel int NULL
 GO
+
+-- 052 Vydej: the delivery driver of an issued document (frmZmenaRidice, Core Doklad.RozvozIDRidic),
+-- its recipient, delivery flag and print flag, which the document list (ctlDoklady) reads.
+ALTER TABLE DOKLADY ADD
+    Rozvoz_IDRidic int NULL,
+    ID_Prijemce int NULL,
+    Rozvoz int NULL,
+    Printed int NULL
+GO

@@ -587,7 +587,6 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Column_.Band
             End Get
         End Property
-        Public Property Appearance As New Appearance
         Public Property ToolTipText As String
         Public Property Fixed As Boolean
         Public Property Enabled As Boolean = True

@@ -769,6 +769,12 @@ Namespace Infragistics.Win
             Next
             Return -1
         End Function
+        ''' <summary>The items whose check box is checked, in list order.</summary>
+        Public ReadOnly Property CheckedItems As List(Of ValueListItem)
+            Get
+                Return ValueListItems.Cast(Of ValueListItem).Where(Function(x) x.CheckState = System.Windows.Forms.CheckState.Checked).ToList()
+            End Get
+        End Property
     End Class
 
     Public Class ValueListsCollection

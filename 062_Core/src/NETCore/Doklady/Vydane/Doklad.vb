@@ -75,5 +75,92 @@ Public Class Doklad
             Core.NETCore.Database.Close(cmd)
         End Try
     End Function
+
+    ''' <summary>Ridic rozvozu dokladu (DOKLADY.Rozvoz_IDRidic); -1 bez ridice.</summary>
+    Public Shared Property RozvozIDRidic(ByVal ID As Integer) As Integer
+        Get
+            Dim cm As New SqlCommand("SELECT Rozvoz_IDRidic FROM DOKLADY WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                Dim r As Object = cm.ExecuteScalar
+                Return If(r Is Nothing OrElse IsDBNull(r), -1, CInt(r))
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+        Set(ByVal value As Integer)
+            Dim cm As New SqlCommand("UPDATE DOKLADY SET Rozvoz_IDRidic=@R WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@R", value)
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
+
+    ''' <summary>Odberatel dokladu (DOKLADY.ID_Kontakt); bez nej -1.</summary>
+    Public Shared Property IDOdberatel(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_Kontakt", -1)))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_Kontakt", value)
+        End Set
+    End Property
+
+    ''' <summary>Prijemce dokladu (DOKLADY.ID_Prijemce); bez nej -1.</summary>
+    Public Shared Property IDPrijemce(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_Prijemce", -1)))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_Prijemce", value)
+        End Set
+    End Property
+
+    ''' <summary>Stredisko dokladu (DOKLADY.ID_Stredisko); bez nej -1.</summary>
+    Public Shared Property IDStredisko(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_Stredisko", -1)))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_Stredisko", value)
+        End Set
+    End Property
+
+    ''' <summary>Doklad se rozvazi (DOKLADY.Rozvoz = 1).</summary>
+    Public Shared Property Rozvoz(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Sloupec(ID, "Rozvoz", 0)) = 1
+        End Get
+        Set(ByVal value As Boolean)
+            ZapsatSloupec(ID, "Rozvoz", If(value, 1, 0))
+        End Set
+    End Property
+
+    ''' <summary>Hodnota sloupce Nazev dokladu ID (nazev jen z clenu teto tridy); bez hodnoty Vychozi.</summary>
+    Private Shared Function Sloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Vychozi As Object) As Object
+        Dim cm As New SqlCommand("SELECT " & Nazev & " FROM DOKLADY WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Dim r As Object = cm.ExecuteScalar
+            Return If(r Is Nothing OrElse IsDBNull(r), Vychozi, r)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Private Shared Sub ZapsatSloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Hodnota As Object)
+        Dim cm As New SqlCommand("UPDATE DOKLADY SET " & Nazev & "=@H WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@H", Hodnota)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
 End Class
 End Namespace
