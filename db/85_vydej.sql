@@ -24,10 +24,9 @@ ALTER TABLE DOKLADY_Prijemky ADD
 GO
 
 -- 052 Vydej: the delivery driver of an issued document (frmZmenaRidice, Core Doklad.RozvozIDRidic),
--- its recipient, delivery flag and print flag, which the document list (ctlDoklady) reads.
+-- its delivery flag and print flag, which the document list (ctlDoklady) reads.
 ALTER TABLE DOKLADY ADD
     Rozvoz_IDRidic int NULL,
-    ID_Prijemce int NULL,
     Rozvoz int NULL,
     Printed int NULL
 GO
