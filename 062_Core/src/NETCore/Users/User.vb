@@ -251,6 +251,9 @@ Public Class User
         ' Sekce casti Reklamace (027).
         Reklamace = 12
         Vratky_List = 13
+        ''' <summary>Vydane doklady (052 ctlDoklady) a vydejky (052 ctlVydejky).</summary>
+        Dobropisy = 16
+        SKL_Vydejky = 15
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -376,6 +379,20 @@ Public Class User
         OwnProvoz_Pripojene = 57
         OwnStreidsko = 58
         OwnStredisko_Pripojene = 59
+        ' Tytez volby, jak je jmenuji vydane doklady (052 ctlDoklady).
+        VsechnaStrediska = Plny_pristup
+        VlastniPartneri = VlastniKontakty
+        AktualniStredisko = VlastniStredisko
+        AktualniStrediskoSPripojenymi = VlastniStrediskoAPripojene
+        StrediskoUzivatele = VlastniStrediskoUzivatele
+        StrediskoUzivateleSPripojenymi = VlastniStrediskoUzivateleAPripojene
+        ' Volby vydejek (052 ctlVydejky): vse, jen sklad relace, jen vlastni odberatele, vlastni
+        ' odberatele skladu relace, nic (jen sklad relace).
+        AllAll = Plny_pristup
+        AllThisSklad = Omezene_jen_sklady
+        AllMyClients = Omezene_jen_vlastni
+        AllMyClientsThisSklad = Omezeni_vlastni_nebo_sklad
+        No = Zakazano
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>
@@ -430,6 +447,17 @@ Public Class User
             Case Else
                 Return ""
         End Select
+    End Function
+
+    ''' <summary>Vidi uzivatel jen informace svych partneru (UZIVATELE_Role.ViewOwnPartnerInformations); bez role ne.</summary>
+    Public Shared Function ViewOwnPartnerInformations(ByVal IDUser As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT isnull(R.ViewOwnPartnerInformations,0) FROM UZIVATELE_Role R INNER JOIN UZIVATELE U ON U.ID_Role=R.ID WHERE U.ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDUser)
+            Return Val(cm.ExecuteScalar & "") <> 0
+        Finally
+            Database.Close(cm)
+        End Try
     End Function
 
     ''' <summary>Co role uzivatele skryva v cenach; bez role nic.</summary>
