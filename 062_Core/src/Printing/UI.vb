@@ -211,7 +211,7 @@ Public Module UI
     ''' partner zaznamu (jeho vychozi tiskopis skupiny ma prednost, kdyz ho ma).
     ''' </summary>
     Public Sub PrintDialog(ByVal ID_Skupina As Integer, ByVal ID As Object, ByVal Nazev As String, ByVal Owner As IWin32Window, ByVal IDPartner As Integer)
-        PrintDialog(ID_Skupina, CInt(Val(ID & "")), Nazev, Owner)
+        PrintDialog(ID_Skupina, CStr(ID & ""), Nazev, TryCast(Owner, Form), IDPartner)
     End Sub
 End Module
 End Namespace
