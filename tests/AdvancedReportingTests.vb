@@ -47,6 +47,45 @@ Public Class AdvancedReportingTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The shown report exported with the form's Export button (the viewer's ExportReport): the file
+    ''' named in the save dialog holds the report's title, its text object and its rows.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportWritesTheShownReportToTheChosenFile()
+        Dim Soubor = IO.Path.Combine(IO.Path.GetTempPath, "ar-export-" & IDReport & ".txt")
+        Using F As New IxleZa.AdvancedReporting.frmAdvancedReporting(True)
+            F.Show()
+            Find(Of UltraTree)(F, "TreeOuts").Nodes("L1_Testy AR").Nodes(CStr(IDReport)).Selected = True
+            Application.DoEvents()
+            Strips(F).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = "Spustit").PerformClick()
+            ' The save dialog: the file's name typed, then its Save button.
+            Using Tick As New Timer With {.Interval = 200}
+                AddHandler Tick.Tick, Sub()
+                                          Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(d) d.Modal AndAlso d.Visible)
+                                          If Dlg Is Nothing Then Return
+                                          Tick.Stop()
+                                          All(Dlg).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Soubor
+                                          All(Dlg).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                                      End Sub
+                Tick.Start()
+                Find(Of Ixleza.Controls.IStandardButton)(F, "btnExport").PerformClick()
+            End Using
+        End Using
+        Try
+            Dim Text = IO.File.ReadAllText(Soubor)
+            Assert.StartsWith("Směrnice AR", Text)
+            Assert.Contains("Kod_Cizi: Přehled", Text)
+            Assert.Contains("Směrnice přehledu AR", Text)
+        Finally
+            IO.File.Delete(Soubor)
+        End Try
+    End Sub
+
+    Private Shared Function All(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) All(x).Concat({x}))
+    End Function
+
     Private Shared Function Strips(c As Control) As IEnumerable(Of ToolStrip)
         Return c.Controls.OfType(Of ToolStrip).Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Strips(x)))
     End Function

@@ -38,6 +38,8 @@ Public Class PrevodTests
         Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Sklad IN (" & SkladZdroj & "," & SkladCil & ")")
         Value("DELETE FROM DOKLADY_Prevody_Polozky WHERE ID_Prevod IN (SELECT ID FROM DOKLADY_Prevody WHERE ID_SkladZdroj=" & SkladZdroj & ")")
         Value("DELETE FROM DOKLADY_Prevody WHERE ID_SkladZdroj=" & SkladZdroj)
+        Value("DELETE FROM DOKLADY_Vyroba_Polozky WHERE ID_Vyroba IN (SELECT ID FROM DOKLADY_Vyroba WHERE ID_Sklad=" & SkladZdroj & ")")
+        Value("DELETE FROM DOKLADY_Vyroba WHERE ID_Sklad=" & SkladZdroj)
         Value("DELETE FROM SKLAD_Karty WHERE ID_Sklad IN (" & SkladZdroj & "," & SkladCil & ")")
         For Each s In Made
             Value(s)
@@ -155,6 +157,28 @@ Public Class PrevodTests
     Private Shared Function Skladem(IDSklad As Integer, IDProdukt As Integer) As Double
         Return CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID_Sklad=@p0 AND ID_Produkt=@p1", IDSklad, IDProdukt))
     End Function
+
+    ''' <summary>
+    ''' A product (group V032, level 1, supplier 1, with that supplier's product) made of 2 of A's
+    ''' group and 1 of B's group; returns the supplier's product.
+    ''' </summary>
+    Private Function Vyrobek() As Integer
+        Dim Skupina = Insert("SKLAD_Produkty", "INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_MJ_Zakladni, ID_Parent, ID_Level, ID_Dodavatel) VALUES (N'V032', 3, -1, 1, 1)")
+        Dim IDProdukt = Insert("SKLAD_Produkty", "INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_MJ_Zakladni, ID_Parent, ID_Dodavatel) VALUES (N'V032', 3, @p0, 1)", Skupina)
+        For Each Dil In {New Object() {ProduktA, 2}, New Object() {ProduktB, 1}}
+            Insert("SKLAD_Produkty_Kusovnik", "INSERT INTO SKLAD_Produkty_Kusovnik (ID_Celek, ID_Dil, ID_Typ, Mnozstvi) VALUES (@p0, (SELECT ID_Parent FROM SKLAD_Produkty WHERE ID=@p1), 1, @p2)", Skupina, Dil(0), Dil(1))
+        Next
+        Return IDProdukt
+    End Function
+
+    ''' <summary>The production dialog (FDVyrobit) with the product V032 picked in its list and Mnozstvi typed (then Obnovit).</summary>
+    Private Shared Sub Vybrat(f As Form, Mnozstvi As Double)
+        Dim Grd = Find(Of UltraGrid)(f, "grdVrobky")
+        Grd.Selected.Rows.Clear()
+        RowOf(Grd, "Kod_Zbozi", "V032").Selected = True
+        Find(Of Ixleza.Controls.INumericEditor)(f, "nmMnozstvi").Value = Mnozstvi
+        Raise(Find(Of Control)(f, "btnRefresh"), "OnClick", EventArgs.Empty)
+    End Sub
 
     Private Sub Na(IDSklad As Integer)
         Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, IDSklad)
@@ -309,6 +333,56 @@ Public Class PrevodTests
             Driving(Sub() Click(L, "Odstranit"), Sub(b) Answer(DialogResult.Yes, b))
             Assert.Null(RowOf(Grd, "Cislo", "V032-1"))
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Vyroba WHERE ID=@p0", ID)))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' PREHLED_VYROBY's Nový: 3 of a product made of 2 of A and 1 of B, produced at once (Vyrobit).
+    ''' A goes from 10 to 4, B from 8 to 5, the product's card holds 3; opened from the list, the
+    ''' order is produced and keeps the note typed in it.
+    ''' </summary>
+    <Fact>
+    Public Sub PREHLED_VYROBY_ProducesAProductFromTwoComponents()
+        Core.NETCore.Vyroba.IProductionOrder.IFC = New IxleZa.Prevod.PCLVyroba
+        Dim IDVyrobek = Vyrobek()
+        Using L As New IxleZa.Prevod.FLVyroba
+            L.Show()
+            Application.DoEvents()
+            Driving(Sub() Click(L, "Nový"), Sub(f)
+                                                Vybrat(f, 3)
+                                                Raise(Find(Of Control)(f, "btnVyrobit"), "OnClick", EventArgs.Empty)
+                                            End Sub, Sub(b) Answer(DialogResult.OK, b))
+            Assert.Equal(4.0, Skladem(SkladZdroj, ProduktA))
+            Assert.Equal(5.0, Skladem(SkladZdroj, ProduktB))
+            Assert.Equal(3.0, Skladem(SkladZdroj, IDVyrobek))
+
+            Dim Grd = Find(Of UltraGrid)(L, "IxleZaGrid1")
+            Dim Row = RowOf(Grd, "KodVyrobku", "V032")
+            Grd.Selected.Rows.Clear()
+            Row.Selected = True
+            Dim Stav As String = Nothing
+            Driving(Sub() Click(L, "Otevřít"), Sub(f)
+                                                   Stav = Find(Of Control)(f, "lblStavPrevodu").Text
+                                                   Find(Of Control)(f, "TxtPoznamka").Text = "Hotovo 032"
+                                                   Find(Of Button)(f, "BtnOK").PerformClick()
+                                               End Sub)
+            Assert.Equal("Vyrobeno", Stav)
+            Assert.Equal("Hotovo 032", Value("SELECT Poznamka FROM DOKLADY_Vyroba WHERE ID_Sklad=@p0", SkladZdroj))
+        End Using
+    End Sub
+
+    ''' <summary>6 of the product need 12 of A where 10 are in stock: the dialog reports the shortage and does not produce.</summary>
+    <Fact>
+    Public Sub PREHLED_VYROBY_RefusesAProductWithoutEnoughComponents()
+        Vyrobek()
+        Using f As New IxleZa.Prevod.FDVyrobit(-1, SkladZdroj)
+            f.Show()
+            Application.DoEvents()
+            Vybrat(f, 6)
+            Assert.Equal("Pro některé položky není dostatečná zásoba", Find(Of Control)(f, "lblResult").Text)
+            Assert.False(Find(Of Control)(f, "btnVyrobit").Enabled)
+            Assert.Equal(10.0, Skladem(SkladZdroj, ProduktA))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Vyroba WHERE ID_Sklad=@p0", SkladZdroj)))
         End Using
     End Sub
 End Class

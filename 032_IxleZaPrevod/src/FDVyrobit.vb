@@ -355,7 +355,7 @@ Public Class FDVyrobit
             'pozice na kusovnik
             Dim IDMat As Integer = IxleZaGrid1.SelectedID("ID_Dil")
             If IDMat > 0 Then
-                Dim frm As FDSkladKarta = SkladoveKarty.Skupina.GetNew.Open(IDMat, iIDSklad)
+                Dim frm = SkladoveKarty.Skupina.GetNew.Open(IDMat, iIDSklad)
             End If
         End If
     End Sub

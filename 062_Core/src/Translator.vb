@@ -39,6 +39,15 @@ Public Class Translator
                "WHEN " & CInt(NETCore.Vyroba.Enums.ProduceStates.Vyrobeno) & " THEN N'Vyrobeno' ELSE N'' END as " & [Alias]
     End Function
 
+    ''' <summary>Nazev stavu vyrobniho prikazu (DOKLADY_Vyroba.Valid), jak ho uvadi TSQLProduceStates.</summary>
+    Public Shared Function TENUMProduceStates(ByVal State As Integer) As String
+        Select Case State
+            Case NETCore.Vyroba.Enums.ProduceStates.Zahajeno : Return "Zahájeno"
+            Case NETCore.Vyroba.Enums.ProduceStates.Vyrobeno : Return "Vyrobeno"
+            Case Else : Return ""
+        End Select
+    End Function
+
     ''' <summary>
     ''' Vyraz T-SQL s nazvem stavu zapisu dokladu ve fiskalnim modulu (kontrola FM: 0 a 1 zapsano,
     ''' 2 zapsano jiny den, 3 vystaveno jiny den, 4 nezapsano), pojmenovany Alias.

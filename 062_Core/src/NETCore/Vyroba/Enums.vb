@@ -11,6 +11,10 @@ Public Class Enums
     Public Enum ProduceStates
         Zahajeno = 0
         Vyrobeno = 1
+        ''' <summary>Vysledek dokonceni: potvrzene mnozstvi (QtyCommited) je mensi nez vyrabene.</summary>
+        Zahajeno_Nepotvrzeno_Kompletne = 2
+        ''' <summary>Vysledek dokonceni: prikaz nema sklad (ID_Sklad).</summary>
+        Zahajeno_Bez_Vychoziho_Skladu = 3
     End Enum
 End Class
 End Namespace

@@ -37,5 +37,26 @@ Public Class Skupina
         End Try
         Return Karty
     End Function
+
+    ''' <summary>
+    ''' Stav skupiny IDSkupina ve skladu IDSklad (soucet MJ_FIFO jejich karet), jak ho pocita
+    ''' Core.Shared...Skupina.MJSkladem; posledni priznak na souctu nic nemeni.
+    ''' </summary>
+    Public Shared Function MJSkladem(ByVal IDSkupina As Integer, ByVal IDSklad As Integer, ByVal VsechnySklady As Boolean, ByVal JenHlavni As Boolean, ByVal Aktualni As Boolean) As Double
+        Return Core.Shared.NETCore.Sklad.SkladoveKarty.Skupina.MJSkladem(IDSkupina, IDSklad, VsechnySklady, JenHlavni)
+    End Function
+
+    ''' <summary>Rezervovane mnozstvi skupiny IDSkupina ve skladu IDSklad (soucet MJ_Rezervace jejich karet).</summary>
+    Public Shared Function MJRezervace(ByVal IDSkupina As Integer, ByVal IDSklad As Integer) As Double
+        Dim cm As New SqlCommand("SELECT sum(isnull(SKLAD_Karty.MJ_Rezervace,0)) FROM SKLAD_Karty JOIN SKLAD_Produkty ON SKLAD_Produkty.ID=SKLAD_Karty.ID_Produkt " &
+                                 "WHERE SKLAD_Produkty.ID_Parent=@Skupina AND SKLAD_Karty.ID_Sklad=@Sklad", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
+            cm.Parameters.AddWithValue("@Sklad", IDSklad)
+            Return Database.cSysnum(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace
