@@ -165,7 +165,7 @@ Public Class BankaTests
     Public Sub ExportPrikazuCitiBank()
         ' The order exported in the CitiBank format that 045 writes (ixtavik.CityBank), read back.
         Dim ID = Prikaz()
-        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-" & ID) & IO.Path.DirectorySeparatorChar
+        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-" & ID & "-" & Diagnostics.Process.GetCurrentProcess.Id) & IO.Path.DirectorySeparatorChar
         IO.Directory.CreateDirectory(Slozka)
         Try
             Using f As New IxleZa.Banka.FrmExportPrikazu(ID)
@@ -210,7 +210,7 @@ Public Class BankaTests
         ' The bank document interface's import (FrmImport, the folder of the setting) hands the
         ' file to the wizard, which reads it with the chosen bank's format, checks and saves it and
         ' archives the file; the payment is matched to the partner whose account paid it.
-        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-import") & IO.Path.DirectorySeparatorChar
+        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-import-" & Diagnostics.Process.GetCurrentProcess.Id) & IO.Path.DirectorySeparatorChar
         IO.Directory.CreateDirectory(Slozka)
         Vypis(Slozka & "vypis.csv")
         Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100045001")
@@ -251,7 +251,7 @@ Public Class BankaTests
         ' The imported payment opened as a bank document (BankovniDoklad, as MapClasses hands it
         ' 045's interface) and matched to the liability by its number: the liability is paid.
         Core.NETCore.Banka.BankovniDoklad.SetNew(IxleZa.Banka.PCLBankovniDoklady.GetInterface)
-        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-platba.csv"))
+        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-platba-" & Diagnostics.Process.GetCurrentProcess.Id & ".csv"))
         Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
         ' Forms open inside the main window (the user's setting), as AddForm shows them here.

@@ -256,23 +256,26 @@ Public Class LogisticsTests
                 Application.DoEvents()
                 Dim Customers = Find(Of Control)(F, "CtlRoutePlanCustomers1")
                 Dim Grid = Find(Of Core.IxleZaGrid)(Customers, "Grd")
-                Dim Ids = Enumerable.Range(0, Grid.Rows.Count).Select(Function(i) CInt(Grid.Rows(i).Cells("ID").Value)).ToList
-                Assert.Equal({Alfa, Branch, Beta}, Ids)
-                Assert.Equal("Alfa Auto", Grid.Rows(1).Cells("Nazev_Firmy").Value)
-                Assert.Equal(1, CInt(Grid.Rows(1).Cells("Level").Value))
-                Assert.Equal(49.22, CDbl(Grid.Rows(2).Cells("GPSLat").Value), 5)
+                ' The list holds every partner; this test looks at its own three, in the list's order.
+                Dim Pocet = Grid.Rows.Count
+                Dim Ours = Enumerable.Range(0, Pocet).Select(Function(i) Grid.Rows(i)).Where(Function(r) {Alfa, Branch, Beta}.Contains(CInt(r.Cells("ID").Value))).ToList
+                Assert.Equal({Alfa, Branch, Beta}, Ours.Select(Function(r) CInt(r.Cells("ID").Value)))
+                Assert.Equal("Alfa Auto", Ours(1).Cells("Nazev_Firmy").Value)
+                Assert.Equal(1, CInt(Ours(1).Cells("Level").Value))
+                Assert.Equal(49.22, CDbl(Ours(2).Cells("GPSLat").Value), 5)
 
                 ' Beta has a delivery note: it stays.
-                Grid.Rows(2).Selected = True
+                Ours(2).Selected = True
                 ' The question, then the message that the partner can't be deleted.
                 Assert.Equal(2, AnsweringMessageBoxes(Sub() Click(Customers, "Odstranit"), DialogResult.Yes))
                 Assert.Equal(1, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty WHERE ID=@p0", Beta)))
                 ' The branch has nothing: it goes, from the list too.
-                Grid.Rows(2).Selected = False
-                Grid.Rows(1).Selected = True
+                Dim Radek = Function(ID As Integer) Enumerable.Range(0, Grid.Rows.Count).Select(Function(i) Grid.Rows(i)).First(Function(r) CInt(r.Cells("ID").Value) = ID)
+                Radek(Beta).Selected = False
+                Radek(Branch).Selected = True
                 Assert.Equal(1, AnsweringMessageBoxes(Sub() Click(Customers, "Odstranit"), DialogResult.Yes))
                 Assert.Equal(0, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty WHERE ID=@p0", Branch)))
-                Assert.Equal(2, Grid.Rows.Count)
+                Assert.Equal(Pocet - 1, Grid.Rows.Count)
             End Using
         Finally
             Value("DELETE FROM DOKLADY_Prijemky WHERE ID=@p0; DELETE FROM SYSTEM_Kontakty WHERE ID IN (@p1, @p2, @p3)", Note, Alfa, Branch, Beta)

@@ -312,7 +312,7 @@ Public Class PartneriTests
 
     <Fact>
     Public Sub ImportKontakty_FileImportedAsPartnersWithContacts()
-        Dim Soubor = System.IO.Path.Combine(System.IO.Path.GetTempPath, "kontakty046.csv")
+        Dim Soubor = System.IO.Path.Combine(System.IO.Path.GetTempPath, "kontakty046-" & Diagnostics.Process.GetCurrentProcess.Id & ".csv")
         ' The second line ends early: its missing cells import as empty, and no contact is made.
         System.IO.File.WriteAllText(Soubor, "Nazev;Ulice;Mesto;PSC;ICO;DIC;Email;Telefon" & vbCrLf &
                                      "Test 046 Import A;Husova 1;Brno;60200;12345678;CZ12345678;info@a046.cz;600111222" & vbCrLf &

@@ -13,7 +13,8 @@ Public Class StartFixture
     Public ReadOnly Response As Core.DBConnector.DBConnector.ConnectResponse
 
     Public Sub New()
-        ConnectFilePath = Path.Combine(Path.GetTempPath(), "ixleza-tests.ns")
+        ' One file per test run: runs of other worktrees at the same time point at their own ports.
+        ConnectFilePath = Path.Combine(Path.GetTempPath(), "ixleza-tests-" & Diagnostics.Process.GetCurrentProcess.Id & ".ns")
         StandInConnectFile.Write(ConnectFilePath)
         Response = Core.DBConnector.DBConnector.ConnectToServer(ConnectFilePath)
         If Response.Result <> Core.DBConnector.DBConnector.ConnectResult.ConnectedToServer Then Return

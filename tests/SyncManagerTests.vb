@@ -77,6 +77,8 @@ Public Class SyncManagerTests
         Finally
             f.Close()
             f.Dispose()
+            ' The partners and products this test made (the central ones and those taken over) go again.
+            Value("DELETE FROM SKLAD_Produkty WHERE ID_Dodavatel IN (@p0, @p1); DELETE FROM SYSTEM_Kontakty_AllowSupplier WHERE ID_Supplier=@p0; DELETE FROM SYSTEM_Kontakty WHERE ID IN (@p0, @p1)", Central, Local)
         End Try
     End Sub
 

@@ -163,7 +163,8 @@ Public Class ZapoctyTests
                        Find(Of Button)(d, "btnTisk").PerformClick()
                        Return True
                    End Function)
-        Assert.Equal(Report, CInt(Value("SELECT ID_Report FROM OBROLIN_PrintSpooler WHERE ReportQry='" & ID & "'")))
+        ' Other tests' print jobs may name a document of the same ID: only this report's job counts.
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM OBROLIN_PrintSpooler WHERE ReportQry='" & ID & "' AND ID_Report=" & Report)))
         Dim Cislo = CStr(Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", ID))
         Assert.Equal("Partner Zápočet", Value("SELECT Adresa_ODB_Nazev FROM DOKLADY WHERE ID=@ID", ID))
         Okno.ConfirmDialog()
