@@ -193,7 +193,7 @@ Public Class BankaTests
         Assert.Equal("2000145399", Value("SELECT Cil_Ucet_Cislo FROM BANKA_Prikazy_Polozky WHERE ID_Prikaz=@ID", ID) & "")
         Assert.Equal(Partner, CInt(Value("SELECT ID_Kontakt FROM BANKA_Prikazy_Polozky WHERE ID_Prikaz=@ID", ID)))
         Assert.Equal(1, Find(Of UltraGrid)(Polozky, "Grd").Rows.Count)
-        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-" & ID) & IO.Path.DirectorySeparatorChar
+        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-" & ID & "-" & Diagnostics.Process.GetCurrentProcess.Id) & IO.Path.DirectorySeparatorChar
         IO.Directory.CreateDirectory(Slozka)
         Try
             Using E As New IxleZa.Banka.FrmExportPrikazu(ID)
@@ -238,7 +238,7 @@ Public Class BankaTests
         ' The bank document interface's import (FrmImport, the folder of the setting) hands the
         ' file to the wizard, which reads it with the chosen bank's format, checks and saves it and
         ' archives the file; the payment is matched to the partner whose account paid it.
-        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-import") & IO.Path.DirectorySeparatorChar
+        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-import-" & Diagnostics.Process.GetCurrentProcess.Id) & IO.Path.DirectorySeparatorChar
         IO.Directory.CreateDirectory(Slozka)
         Vypis(Slozka & "vypis.csv")
         Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100045001")
@@ -277,7 +277,7 @@ Public Class BankaTests
     <Fact>
     Public Sub SeznamVypisu()
         ' BANK_VYPIS: the statement list shows the imported payment with the partner it was matched to.
-        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-seznam.csv"))
+        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-seznam-" & Diagnostics.Process.GetCurrentProcess.Id & ".csv"))
         Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
         Try
@@ -300,7 +300,7 @@ Public Class BankaTests
         ' The imported payment opened as a bank document (BankovniDoklad, as MapClasses hands it
         ' 045's interface) and matched to the liability by its number: the liability is paid.
         Core.NETCore.Banka.BankovniDoklad.SetNew(IxleZa.Banka.PCLBankovniDoklady.GetInterface)
-        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-platba.csv"))
+        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-platba-" & Diagnostics.Process.GetCurrentProcess.Id & ".csv"))
         Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
         ' Forms open inside the main window (the user's setting), as AddForm shows them here.
