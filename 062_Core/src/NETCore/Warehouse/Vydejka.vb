@@ -109,19 +109,10 @@ Public Class Vydejka
     ''' <summary>Doklad (DOKLADY), k nemuz vydejka patri; -1 zadny.</summary>
     Public Shared Property IDDoklad(ByVal ID As Integer) As Integer
         Get
-            Dim v As Object = Hodnota("ID_Doklad", ID)
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
+            Return CInt(Val(Sloupec(ID, "ID_Doklad", -1)))
         End Get
         Set(ByVal value As Integer)
-            Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET ID_Doklad=@Doklad WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Doklad", value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            ZapsatSloupec(ID, "ID_Doklad", value)
         End Set
     End Property
 
@@ -211,14 +202,8 @@ Public Class Vydejka
 
     ''' <summary>Hodnota sloupce Nazev vydejky ID (nazev jen z clenu teto tridy); bez hodnoty Vychozi.</summary>
     Private Shared Function Sloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Vychozi As Object) As Object
-        Dim cm As New SqlCommand("SELECT " & Nazev & " FROM DOKLADY_Prijemky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim r As Object = cm.ExecuteScalar
-            Return If(r Is Nothing OrElse IsDBNull(r), Vychozi, r)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim r As Object = Hodnota(Nazev, ID)
+        Return If(r Is Nothing OrElse IsDBNull(r), Vychozi, r)
     End Function
 
     Private Shared Sub ZapsatSloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Hodnota As Object)

@@ -178,24 +178,10 @@ Public Class Doklad
     ''' <summary>Ridic rozvozu dokladu (DOKLADY.Rozvoz_IDRidic); -1 bez ridice.</summary>
     Public Shared Property RozvozIDRidic(ByVal ID As Integer) As Integer
         Get
-            Dim cm As New SqlCommand("SELECT Rozvoz_IDRidic FROM DOKLADY WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Dim r As Object = cm.ExecuteScalar
-                Return If(r Is Nothing OrElse IsDBNull(r), -1, CInt(r))
-            Finally
-                Database.Close(cm)
-            End Try
+            Return CInt(Val(Sloupec(ID, "Rozvoz_IDRidic", -1)))
         End Get
         Set(ByVal value As Integer)
-            Dim cm As New SqlCommand("UPDATE DOKLADY SET Rozvoz_IDRidic=@R WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@R", value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            ZapsatSloupec(ID, "Rozvoz_IDRidic", value)
         End Set
     End Property
 
@@ -241,14 +227,8 @@ Public Class Doklad
 
     ''' <summary>Hodnota sloupce Nazev dokladu ID (nazev jen z clenu teto tridy); bez hodnoty Vychozi.</summary>
     Private Shared Function Sloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Vychozi As Object) As Object
-        Dim cm As New SqlCommand("SELECT " & Nazev & " FROM DOKLADY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim r As Object = cm.ExecuteScalar
-            Return If(r Is Nothing OrElse IsDBNull(r), Vychozi, r)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim r As Object = Hodnota(Nazev, ID)
+        Return If(r Is Nothing OrElse IsDBNull(r), Vychozi, r)
     End Function
 
     Private Shared Sub ZapsatSloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Hodnota As Object)
