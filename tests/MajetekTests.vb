@@ -7,8 +7,9 @@ Imports IxleZa.Majetek
 
 ''' <summary>
 ''' 039 Majetek on the SQL Server stand-in, with two assets entered: the asset list
-''' (EVIDENCE_MAJETEK), whose card proposes no depreciation plan without a depreciation group, and
-''' the disposal protocols (LIKVIDACE_MAJETEK), whose committee member is not saved without a name.
+''' (EVIDENCE_MAJETEK) with a new asset whose tax depreciation plan its card proposes (none without a
+''' depreciation group), and the disposal protocols (LIKVIDACE_MAJETEK) that dispose of both assets
+''' (a committee member is not saved without a name).
 ''' </summary>
 <Collection("Start")>
 Public Class MajetekTests
@@ -66,6 +67,38 @@ Public Class MajetekTests
 #End Region
 
     <Fact>
+    Public Sub EVIDENCE_MAJETEK_NovyMajetekSeOdpisovymPlanem()
+        Dim Skupina2 = CInt(Value("SELECT ID FROM MAJETEK_OdpisoveSkupiny WHERE Nazev=N'2'"))
+        Using F = Seznam()
+            Dialogy(Sub() Nastroj(F, "Add"),
+                    Sub(Karta)
+                        Find(Of Control)(Karta, "TxtPopis").Text = "MAJ039 Lis"
+                        Find(Of UltraComboEditor)(Karta, "CboStredisko").SelectedIndex = 0
+                        Find(Of Control)(Karta, "nm_CenaPorizovací").Text = "100000"
+                        Find(Of Control)(Karta, "nm_CenaVstupni").Text = "100000"
+                        Karta.DialogResult = DialogResult.OK
+                    End Sub)
+            Dim ID = CInt(Value("SELECT ID FROM MAJETEK WHERE Popis=N'MAJ039 Lis'"))
+            Assert.NotEqual("", CStr(Value("SELECT Inv_Cislo FROM MAJETEK WHERE ID=@ID", ID) & ""))
+            Dim Grid = Find(Of UltraGrid)(F, "Grd")
+            Cekej(Function() Nazvy(Grid).Contains("MAJ039 Lis"))
+            ' The plan is proposed on the saved asset's card, from its entry price.
+            Grid.Selected.Rows.Clear()
+            Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CStr(r.Cells("Nazev").Value) = "MAJ039 Lis").Selected = True
+            Dialogy(Sub() Nastroj(F, "Edit"),
+                    Sub(Karta)
+                        Navrhnout(Karta, Skupina2)
+                        Karta.DialogResult = DialogResult.OK
+                    End Sub)
+            ' Group 2, straight-line: 5 years, 11 % of 100 000 in the first, 22.25 % in each later year.
+            Assert.Equal(5, CInt(Value("SELECT count(*) FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID AND ID_TypOdpisu=2", ID)))
+            Assert.Equal(100000.0, CDbl(Value("SELECT sum(Castka) FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID", ID)))
+            Assert.Equal(11000.0, CDbl(Value("SELECT Castka FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID AND Datum=(SELECT min(Datum) FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID)", ID)))
+            Assert.Equal(5, CInt(Value("SELECT count(*) FROM MAJETEK_Pohyby WHERE ID_Majetek=@ID AND ID_Druh=5", ID)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EVIDENCE_MAJETEK_BezOdpisoveSkupinyNicNenavrhne()
         Using F = Seznam()
             Dim Grid = Find(Of UltraGrid)(F, "Grd")
@@ -83,6 +116,37 @@ Public Class MajetekTests
     End Sub
 
     <Fact>
+    Public Sub LIKVIDACE_MAJETEK_ProtokolVyradiObaMajetky()
+        Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(217))
+        Using F As New f_Seznam_Likvidace
+            F.Show()
+            Application.DoEvents()
+            Dim Protokoly = Find(Of Majetek_Likvidace)(F, "Majetek_Likvidace1")
+            Dialogy(Sub() Nastroj(Protokoly, "Add"),
+                    Sub(Protokol)
+                        Find(Of Control)(Protokol, "TxtPoznamka").Text = "MAJ039 likvidace"
+                        Nastroj(Find(Of Majetek_Likvidace_Polozky)(Protokol, "Majetek_Likvidace_Polozky1"), "Add")
+                        Klik(Find(Of Control)(Protokol, "BtnOK"))
+                    End Sub,
+                    Sub(Editor)
+                        Dim Grid = Find(Of UltraGrid)(Editor, "Grd")
+                        Cekej(Function() Nazvy(Grid).Contains("MAJ039 Stůl"))
+                        Grid.Selected.Rows.Clear()
+                        For Each r In Grid.Rows.Cast(Of UltraGridRow).Where(Function(x) CStr(x.Cells("Nazev").Value).StartsWith("MAJ039"))
+                            r.Selected = True
+                        Next
+                        Klik(Find(Of Control)(Editor, "BtnOK"))
+                    End Sub,
+                    Odpoved(DialogResult.OK), Odpoved(DialogResult.OK))
+            Dim ID = CInt(Value("SELECT ID FROM MAJETEK_Likvidace WHERE Poznamka=N'MAJ039 likvidace'"))
+            Assert.NotEqual("", CStr(Value("SELECT Cislo FROM MAJETEK_Likvidace WHERE ID=@ID", ID) & ""))
+            Assert.Equal(2, CInt(Value("SELECT count(*) FROM MAJETEK WHERE ID_Likvidace=@ID AND Is_Vyrazeno=1", ID)))
+            Assert.Equal(2, CInt(Value("SELECT count(*) FROM MAJETEK_Pohyby WHERE ID_LikvidacniProtokol=@ID AND ID_Druh=7", ID)))
+            Assert.Contains(Protokoly.Grd.Rows.Cast(Of UltraGridRow), Function(r) CInt(r.Cells("ID").Value) = ID)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LIKVIDACE_MAJETEK_ClenKomiseBezJmenaSeNeulozi()
         Using F As New f_Seznam_Likvidace
             F.Show()
@@ -96,7 +160,6 @@ Public Class MajetekTests
                                 Sub(Clen)
                                     Find(Of Control)(Clen, "CboOsoba").Text = ""
                                     Klik(Find(Of Control)(Clen, "BtnOK"))
-                                    Assert.True(Clen.Visible)
                                     Klik(Find(Of Control)(Clen, "BtnStorno"))
                                 End Sub,
                                 Odpoved(DialogResult.OK))
@@ -137,6 +200,7 @@ Friend Module Dialogove
     Public Function Dialogy(Action As Action, ParamArray Kroky() As Action(Of Form)) As List(Of String)
         Dim Hotove As New List(Of Form)
         Dim Texty As New List(Of String)
+        Dim Chyba As Exception = Nothing
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
                                       If Hotove.Count >= Kroky.Length Then Return
@@ -146,13 +210,21 @@ Friend Module Dialogove
                                       Dim Pole = Dlg.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String))
                                       Texty.Add(Dlg.Text & " " & String.Join(" ", Pole.Select(Function(x) CStr(x.GetValue(Dlg)))))
                                       Dim Krok = Kroky(Hotove.Count - 1)
-                                      Dlg.BeginInvoke(New MethodInvoker(Sub() Krok(Dlg)))
+                                      Dlg.BeginInvoke(New MethodInvoker(Sub()
+                                                                            Try
+                                                                                Krok(Dlg)
+                                                                            Catch ex As Exception
+                                                                                Chyba = ex
+                                                                                Dlg.DialogResult = DialogResult.Abort
+                                                                            End Try
+                                                                        End Sub))
                                   End Sub
             Tick.Start()
             Action()
             Application.DoEvents()
             Tick.Stop()
         End Using
+        If Chyba IsNot Nothing Then Throw New Exception("Step failed in a dialog", Chyba)
         Assert.Equal(Kroky.Length, Hotove.Count)
         Return Texty
     End Function

@@ -254,6 +254,11 @@ Public Class Database
         If s.Contains(".") Or s.Contains(",") Then Return Replace(Format(num, "#0.0000"), ",", ".") Else Return Replace(Format(num, "#0.00"), ",", ".")
     End Function
 
+    ''' <summary>Text of a number field as the forms show it (grouped, with a currency): read by cSysnum first.</summary>
+    Public Shared Function cSQLnum(ByVal num As String) As String
+        Return cSQLnum(cSysnum(num))
+    End Function
+
     ''' <summary>
     ''' Also matches ##TRD markers. Without a marker the default False is returned.
     ''' </summary>
