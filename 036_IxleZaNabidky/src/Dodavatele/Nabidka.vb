@@ -123,8 +123,8 @@ Public Class Nabidka
             ' when it is saved. Later changes to the partner or settings do not reach saved
             ' offers.
             Dim infoDodavatel As Partner.PartnerData = Partner.PartnerInfo(AX_Zakaznik1.IDKontakt, Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
-            Dim adresaSidla As Core.Setting.Structures.Adresa = SettingForProvozovnyStrediskaSklady.AdresaSidla(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo)
-            Dim adresaProvozovna As Core.Setting.Structures.Adresa = SettingForProvozovnyStrediskaSklady.AdresaProvozovny(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.CurrentConnection.mdCurrent.IDProvozovna)
+            Dim adresaSidla As Core.Shared.Setting.Structures.Adresa = SettingForProvozovnyStrediskaSklady.AdresaSidla(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo)
+            Dim adresaProvozovna As Core.Shared.Setting.Structures.Adresa = SettingForProvozovnyStrediskaSklady.AdresaProvozovny(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.CurrentConnection.mdCurrent.IDProvozovna)
             recSet.Fields.Item("Adresa_DOD_Nazev").Value = infoDodavatel.NazevFirmy
             recSet.Fields.Item("Adresa_DOD_Ulice").Value = infoDodavatel.Adresa_Ulice
             recSet.Fields.Item("Adresa_DOD_PSC").Value = infoDodavatel.Adesa_PSC

@@ -13,6 +13,9 @@ Public Class AX_ObchodniPripad
         Full = 2
         Popup = 3
         LabeButtons = 4
+        [ReadOnly] = 5
+        CisloNazev = 6
+        CC_TT = 7
     End Enum
 
     Friend WithEvents LblPripad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

@@ -34,5 +34,8 @@ Public Enum DocumentType
     ''' <summary>Reklamace a zpetne listy (027).</summary>
     Reklamace = 270001
     ZpetnyList = 270002
+    ''' <summary>Nabidky od dodavatelu a odberatelum (036).</summary>
+    DodavatelskaNabidka = Core.[Shared].DocumentSeries.Enums.DocumentType.NabidkaDodavatele
+    NABIDKY_ODBERATELUM = Core.[Shared].DocumentSeries.Enums.DocumentType.NabidkaOdberateli
 End Enum
 End Namespace
