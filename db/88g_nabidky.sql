@@ -67,3 +67,30 @@ CREATE TABLE NABIDKY_Polozky (
     Cena_Celkem float NULL
 )
 GO
+
+-- 035 SkladSprava (storage locations): a position's size, picking flag, who made it and when,
+-- and its deletion; a card's link to a position is cancelled by Deleted 1.
+ALTER TABLE SKLAD_CIS_Pozice ADD
+    ID_Velikost int NULL,
+    Expedition int NULL,
+    Created_UserID int NULL,
+    Created_Date datetime NULL,
+    Deleted int NULL,
+    Deleted_UserID int NULL,
+    Deleted_Date datetime NULL
+GO
+
+ALTER TABLE SKLAD_Karty_Pozice ADD
+    Deleted int NULL
+GO
+
+-- Minimum and maximum stock of a group in a warehouse (sums of its cards'), as the location
+-- manager shows them when positions belong to groups.
+DROP VIEW v_SKLAD_MinMax_Group_Season
+GO
+
+CREATE VIEW v_SKLAD_MinMax_Group_Season AS
+SELECT SKLAD_Produkty.ID_Parent AS ID_Skupina, SKLAD_Karty.ID_Sklad, sum(isnull(SKLAD_Karty.Minimum_MJ,0)) AS MJ_Min, sum(isnull(SKLAD_Karty.Maximum_MJ,0)) AS MJ_Max
+FROM SKLAD_Karty JOIN SKLAD_Produkty ON SKLAD_Produkty.ID = SKLAD_Karty.ID_Produkt
+GROUP BY SKLAD_Produkty.ID_Parent, SKLAD_Karty.ID_Sklad
+GO

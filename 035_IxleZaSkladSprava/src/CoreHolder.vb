@@ -5,5 +5,5 @@ Public Module CoreHolder
     ''' <summary>
     ''' Created once, on first use of this module, and shared program-wide.
     ''' </summary>
-    Public Core As New CoreOld
+    Public CoreInstance As New CoreOld
 End Module

@@ -23,6 +23,8 @@ Public Class SettingForSkladProdukty
     Public Enum WHLocationLevel
         WHCard = 1
         WHGroup = 2
+        Card = WHCard
+        Group = WHGroup
     End Enum
 
     ''' <summary>Typ umisteni ve skladu IDSklad (radek 70000001, spolecny vsem skladum).</summary>
@@ -36,6 +38,13 @@ Public Class SettingForSkladProdukty
     Public Shared ReadOnly Property LocationLevel(ByVal IDSklad As Integer) As WHLocationLevel
         Get
             Return If(Val(Value(70000003)) = WHLocationLevel.WHGroup, WHLocationLevel.WHGroup, WHLocationLevel.WHCard)
+        End Get
+    End Property
+
+    ''' <summary>Uroven pozic, spolecna vsem skladum (radek 70000003).</summary>
+    Public Shared ReadOnly Property LocationLevel() As WHLocationLevel
+        Get
+            Return LocationLevel(-1)
         End Get
     End Property
 

@@ -5,5 +5,7 @@ Namespace NETCore.Produkty.Enums
 Public Enum FindOptions
     ByKod = 1
     ByNazev = 2
+    ''' <summary>Hledani, jak ho okno nabizi samo (podle kodu).</summary>
+    [Default] = ByKod
 End Enum
 End Namespace

@@ -7,5 +7,7 @@ Public Enum TypKarty
     _unknown = -1
     Produkt = 1
     Vyrobci_skupiny = 7
+    ''' <summary>Karta zbozi (produkt).</summary>
+    Zbozi = Produkt
 End Enum
 End Namespace
