@@ -118,8 +118,9 @@ Public Class SkladSpravaTests
 
     <Fact>
     Public Sub PrirazenouPoziciNelzeOdstranit()
-        ' A position with a card is not deleted (a message says why); once DeleteConnection has
-        ' removed the card's link, Delete removes it and the card's simplified position is cleared.
+        ' A position with a card opens locked (no Save) and is not deleted (a message says why);
+        ' once DeleteConnection has removed the card's link, Delete removes it and the card's
+        ' simplified position is cleared.
         Dim F As New IxleZa.Sklad.Sprava.frmSpravceUmisteni
         F.Show()
         Dim ID = Pridat(F, "08")
@@ -131,6 +132,13 @@ Public Class SkladSpravaTests
                             Zpravy.Add(String.Join(" ", D.GetType.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(String)).Select(Function(p) p.GetValue(D))))
                             D.DialogResult = DialogResult.Yes
                         End Sub
+
+        Vybrat(Grid, ID)
+        Dialogs(Sub() ClickTool(F, "Edit"),
+                Sub(D)
+                    Assert.False(Find(Of Button)(D, "BtnSave").Visible)
+                    Find(Of Button)(D, "BtnStorno").PerformClick()
+                End Sub)
 
         Vybrat(Grid, ID)
         Dialogs(Sub() ClickTool(F, "Delete"), Odpovedet)
