@@ -145,7 +145,7 @@ Public Class Sklad_Prodeje
                 "CASE WHEN ISNULL(a_Ciselnik_Staty_Skupiny.ID_Skupina, 0) = 1 THEN '060038' ELSE '060075' END AS CisloLogistiky,            " &
                 "dbo.fn_CustomerCRMFolders (DOKLADY_Prijemky.id_dodavatel) as Folders_Names,              " &
                 "Objednavky.Cislo_objednavky, " & vbTab & vbTab & vbTab & vbTab &
-                Translator.TSQLYesNo("CASE WHEN isnull(OBJEDNAVKY.ID_Podrizeny,-1) > 0 THEN 1 ELSE 0 END", "Podrizeny") &
+                Core.Translator.TSQLYesNo("CASE WHEN isnull(OBJEDNAVKY.ID_Podrizeny,-1) > 0 THEN 1 ELSE 0 END", "Podrizeny") &
                 ", " & vbTab & vbTab & vbTab & vbTab &
                 "CASE WHEN isnull(OBJEDNAVKY.ID_Podrizeny,-1) > 0 THEN isnull(Podrizeni.Nazev,'') ELSE '' END as NazevPodrizeny , " & vbTab & vbTab & vbTab & vbTab & vbTab &
                 "CASE WHEN isnull(Skupiny.Vyprodej,0) = 1 THEN 'ANO' ELSE CASE WHEN isnull(SKLAD_Produkty.Vyprodej,0) = 1 THEN 'ANO' ELSE 'NE' END END as Vyprodej                " &
@@ -574,7 +574,7 @@ Public Class Sklad_Prodeje
                 ' actions below read Selected.Rows(0) and rely on SetTlacitka having disabled them
                 ' when no row is selected.
                 If Grd.SelectedIDs.Count > 0 Then
-                    Dim oManager As Manager
+                    Dim oManager As IxlezaInterface_Manager
                     oManager = Manager.GetInterface
                     oManager.AddItemByGroup(Grd.SelectedID("ID_Produkt"))
                 End If
@@ -605,7 +605,7 @@ Public Class Sklad_Prodeje
                 Core.NETCore.Warehouse.SkladoveKarty.Karta.GetNew.Open(CInt(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value))
             Case "Restrictions"
                 If Not AdvancedAccessManager.HaveAccess(sGUID, AdvancedAccessManager.AdvancedAccessTypes.OpenRestrictions, sNAME, sNAME) Then Return
-                UI.ShowAdvancedManagement(sGUID, sNAME, sNAME, True, False, True, True, False)
+                NETCore.Users.AdvancedAccess.UI.ShowAdvancedManagement(sGUID, sNAME, sNAME, True, False, True, True, False)
         End Select
         ' This runs after every tool click. The CRM_Filter toggle has no Case of its own, so this
         ' is where the folder panel and splitter follow its state.

@@ -449,6 +449,7 @@ Public Class Translator
                 Case 362 : Dim arr() As String = {"Chyba při aktualizaci položky : ", "Błąd aktualizacji pozycji:", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
                 Case 363 : Dim arr() As String = {"Chyba pri initialize row : ", "Bład inicjalizacji row:", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
                 Case 364 : Dim arr() As String = {"Není vybrána statistika.", "Analiza nie została wybrana", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
+                Case 365 : Dim arr() As String = {"dd.MM.yyyy HH:mm", "dd.MM.yyyy HH:mm", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
             End Select
             ' Reached for any key with no Case, including 0 from an unreadable tag, negative keys
             ' and numbers above 374. The empty result is what makes LocalizedString substitute the

@@ -390,7 +390,7 @@ Public Class dodavatele_Nakupy
             If Not NETCore.Users.AdvancedAccess.AdvancedAccessManager.HaveAccess(sGUID, NETCore.Users.AdvancedAccess.AdvancedAccessManager.AdvancedAccessTypes.Export, sNAME, sNAME) Then Return
             NETCore.Exporting.DataExporter.ExportGrid(Me.Grd)
         ElseIf sKey = "Open_AK" Then
-            Partneri.Partner.GetNew.Open(CInt(Me.Grd.Selected.Rows(0).Cells("ID_Kontakt").Value))
+            NETCore.Partneri.Partner.GetNew.Open(CInt(Me.Grd.Selected.Rows(0).Cells("ID_Kontakt").Value))
         ElseIf sKey = "Výdejka" Then
             Warehouse.Prijemka.GetNew.Open(CInt(Me.Grd.Selected.Rows(0).Cells("ID_Prijemka").Value))
         ElseIf sKey = "Vydaný doklad" Then

@@ -439,7 +439,7 @@ Public Class sklad_Obratkovost_Skupiny
                 If Not Users.AdvancedAccess.AdvancedAccessManager.HaveAccess(sGUID, Users.AdvancedAccess.AdvancedAccessManager.AdvancedAccessTypes.Export, sNAME, sNAME) Then Exit Sub
                 Exporting.DataExporter.ExportGrid(Grd)
             Case "Open_AK"
-                Partneri.Partner.GetNew.open(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value)
+                NETCore.Partneri.Partner.GetNew.open(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value)
             Case "Karta produktu"
                 Produkty.Skupina.GetNew.Open(Grd.Selected.Rows(0).Cells("ID_Produkt").Value)
             Case "Skladová karta"

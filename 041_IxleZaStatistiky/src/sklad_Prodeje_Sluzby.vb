@@ -1,5 +1,5 @@
 Imports Core
-Imports Core.IxleZaGrid.SummaryField
+Imports SummaryFormat = Core.IxleZaGrid.SummaryField.SummaryFormat
 Imports Core.NETCore.Warehouse
 Imports Infragistics.Win.UltraWinToolbars
 Imports Infragistics.Win.UltraWinGrid

@@ -591,7 +591,7 @@ vbTab & vbTab & vbTab & vbTab & "SYSTEM_Kontakty Prijemce with (nolock) ON Prije
             Case "Open_AK"
                 ' The second argument tags the caller as the module name, an underscore and this
                 ' method's name.
-                Partneri.Partner.GetNew.Open(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value, System.Reflection.MethodBase.GetCurrentMethod().Module.Name.ToString & "_" & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
+                NETCore.Partneri.Partner.GetNew.Open(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value, System.Reflection.MethodBase.GetCurrentMethod().Module.Name.ToString & "_" & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
 
             Case "Výdejka"
                 Warehouse.Vydejka.GetNew.Open(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value)

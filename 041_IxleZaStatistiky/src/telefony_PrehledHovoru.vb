@@ -135,7 +135,7 @@ Public Class telefony_PrehledHovoru
 
         Catch ex As Exception
             ' Chyba při načítání dat z DB
-            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
 
         ' Ukončíme "notifikaci", že se dokončilo načítání dat do statistik

@@ -99,6 +99,9 @@ Public Class Synaptic_Kontakty_Slozky
         HideCheckboxes = 0
         ShowCheckboxesToClassify = 1
         ShowCheckboxesToSelect = 2
+        ' The statistics (041) pick folders to filter by.
+        MiniView = ShowCheckboxesToSelect
+        CRM_foldersOnly = ShowCheckboxesToSelect
     End Enum
 #End Region
 #Region "Nacteni"

@@ -21,7 +21,7 @@ Namespace Infragistics.UltraChart.Shared.Styles
         XAxisValues = 0 : XSeries : YAxisValues : YSeries : ChartAndLegend : Primary : ItemLabels : VariesBySeries : Row : RowData : DefaultData : CategorySeries : XDateTimeYValue : List
     End Enum
     Public Enum ColorModels
-        LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style : LinearStart
+        LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style : LinearStart : LinearRandom : Random : WireFrame
     End Enum
     Public Enum ColorScaling
         None = 0 : Increasing : Decreasing : Random : Oscillating : Series : EntirePalette
@@ -43,7 +43,7 @@ Namespace Infragistics.UltraChart.Shared.Styles
         None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent : Template : FormattedValue
     End Enum
     Public Enum ChartType
-        LineChart = 0 : ColumnChart : BarChart : AreaChart : PieChart
+        LineChart = 0 : ColumnChart : BarChart : AreaChart : PieChart : LineChart3D : ColumnChart3D : BarChart3D : AreaChart3D : PieChart3D : Stack3DColumnChart : Stack3DBarChart : HeatMapChart3D
     End Enum
 End Namespace
 
@@ -122,6 +122,13 @@ Namespace Infragistics.Win.UltraWinChart
         Public ReadOnly Property Z As New ChartAxis
         Public ReadOnly Property Z2 As New ChartAxis
     End Class
+    Public Class ChartTransform3D
+        Public Property XRotation As Single
+        Public Property YRotation As Single
+        Public Property ZRotation As Single
+        Public Property Scale As Single = 100
+        Public Property Perspective As Single
+    End Class
     Public Class ChartBorder
         Public Property Color As Color
         Public Property DrawStyle As LineDrawStyle
@@ -199,6 +206,10 @@ Namespace Infragistics.Win.UltraWinChart
         Public ReadOnly Property TitleRight As New ChartTitle
         Public ReadOnly Property Tooltips As New ChartTooltips
         Public Property ChartType As ChartType
+        ''' <summary>Rotation and zoom of the 3D types: kept, the chart is drawn flat.</summary>
+        Public ReadOnly Property Transform3D As New ChartTransform3D
+        ''' <summary>Text drawn when there is no data to draw.</summary>
+        Public Property EmptyChartText As String = ""
         Public Property BorderStyle As System.Windows.Forms.BorderStyle
         Public Property TextRenderingHint As System.Drawing.Text.TextRenderingHint
 
@@ -235,6 +246,14 @@ Namespace Infragistics.Win.UltraWinChart
                 Return d
             End Get
         End Property
+
+        ''' <summary>Prints the chart on the printer and page that the settings name.</summary>
+        Public Sub PrintChart(Printer As System.Drawing.Printing.PrinterSettings, Page As System.Drawing.Printing.PageSettings)
+            Dim d = PrintDocument
+            d.PrinterSettings = Printer
+            d.DefaultPageSettings = Page
+            d.Print()
+        End Sub
 
         Public Sub ResetData()
             iDataSource = Nothing
@@ -275,7 +294,16 @@ Namespace Infragistics.Win.UltraWinChart
                 Top += Font.Height + 4
             End If
             Dim Points = Series()
-            If Points.Count = 0 Then Exit Sub
+            If Points.Count = 0 Then
+                If EmptyChartText.Length > 0 Then g.DrawString(EmptyChartText, Font, Brushes.Gray, 4, Top)
+                Exit Sub
+            End If
+            Select Case ChartType
+                Case ChartType.ColumnChart, ChartType.ColumnChart3D, ChartType.BarChart, ChartType.BarChart3D, ChartType.Stack3DColumnChart, ChartType.Stack3DBarChart
+                    DrawColumns(g, Points, Top) : Exit Sub
+                Case ChartType.PieChart, ChartType.PieChart3D
+                    DrawPie(g, Points, Top) : Exit Sub
+            End Select
             Dim Max As Double = 0
             For Each p In Points
                 For Each v In p.Value
@@ -293,6 +321,46 @@ Namespace Infragistics.Win.UltraWinChart
                     Next
                 Next
             End Using
+        End Sub
+
+        ''' <summary>Colour of series s of n, from ColorBegin to ColorEnd with the alpha level.</summary>
+        Private Function SeriesColor(s As Integer, n As Integer) As Color
+            Dim f As Double = If(n <= 1, 0, s / (n - 1))
+            Dim a = ColorModel.ColorBegin, b = ColorModel.ColorEnd
+            Return Color.FromArgb(ColorModel.AlphaLevel, CInt(a.R + (CInt(b.R) - a.R) * f), CInt(a.G + (CInt(b.G) - a.G) * f), CInt(a.B + (CInt(b.B) - a.B) * f))
+        End Function
+
+        ''' <summary>One group of columns a row, one column a value, heights scaled to the largest value.</summary>
+        Private Sub DrawColumns(g As Graphics, Points As List(Of KeyValuePair(Of String, Double())), Top As Integer)
+            Dim Max As Double = Math.Max(1, Points.SelectMany(Function(x) x.Value).DefaultIfEmpty(0).Max)
+            Dim n As Integer = Math.Max(1, Points.Max(Function(x) x.Value.Length))
+            Dim Area As New Rectangle(4, Top, Math.Max(1, Width - 8), Math.Max(1, Height - Top - 4))
+            Dim GroupW As Single = CSng(Area.Width / Points.Count)
+            Dim ColW As Single = Math.Max(1, GroupW * 0.8F / n)
+            For i As Integer = 0 To Points.Count - 1
+                For s As Integer = 0 To Points(i).Value.Length - 1
+                    Dim h As Single = CSng(Math.Max(0, Points(i).Value(s)) / Max * Area.Height)
+                    Using br As New SolidBrush(SeriesColor(s, n))
+                        g.FillRectangle(br, Area.Left + GroupW * i + GroupW * 0.1F + ColW * s, Area.Bottom - h, ColW, h)
+                    End Using
+                Next
+            Next
+        End Sub
+
+        ''' <summary>The rows' first values as slices of a circle.</summary>
+        Private Sub DrawPie(g As Graphics, Points As List(Of KeyValuePair(Of String, Double())), Top As Integer)
+            Dim Values = Points.Select(Function(x) If(x.Value.Length > 0, Math.Max(0, x.Value(0)), 0)).ToList
+            Dim Sum As Double = Values.Sum
+            If Sum <= 0 Then Exit Sub
+            Dim d As Integer = Math.Max(1, Math.Min(Width - 8, Height - Top - 4))
+            Dim Start As Single = 0
+            For i As Integer = 0 To Values.Count - 1
+                Dim Sweep As Single = CSng(Values(i) / Sum * 360)
+                Using br As New SolidBrush(SeriesColor(i, Values.Count))
+                    g.FillPie(br, 4, Top, d, d, Start, Sweep)
+                End Using
+                Start += Sweep
+            Next
         End Sub
 
         Public Event DataItemOver As Global.Infragistics.UltraChart.Shared.Events.ChartDataEventHandler

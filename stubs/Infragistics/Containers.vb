@@ -107,6 +107,7 @@ Namespace Infragistics.Win.UltraWinScrollBar
     Public Class ScrollBarLook
         Public Property ViewStyle As ScrollBarViewStyle
         Public Property Appearance As New Appearance
+        Public Property ScrollBarArrowStyle As Global.Infragistics.Win.UltraWinScrollBar.ScrollBarArrowStyle
     End Class
 End Namespace
 

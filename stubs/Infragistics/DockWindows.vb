@@ -10,6 +10,8 @@ Namespace Infragistics.Win.UltraWinDock
 
     Public MustInherit Class DockablePaneBase
         Public Property Size As Size
+        ''' <summary>Shows the pane's controls again.</summary>
+        Public MustOverride Sub Show()
     End Class
 
     Public Class DockAreaPane
@@ -20,6 +22,14 @@ Namespace Infragistics.Win.UltraWinDock
         Public ReadOnly Property DockedLocation As DockedLocation
         Public Property ChildPaneStyle As ChildPaneStyle
         Public ReadOnly Property Panes As New List(Of DockablePaneBase)
+        Public Property DockedBefore As Guid
+        Public Property SelectedTabIndex As Integer
+        Public Property FloatingLocation As Point
+        Public Overrides Sub Show()
+            For Each p In Panes
+                p.Show()
+            Next
+        End Sub
     End Class
 
     ''' <summary>The dock areas of a manager; their control panes join the manager's ControlPanes.</summary>
@@ -34,6 +44,11 @@ Namespace Infragistics.Win.UltraWinDock
             For Each a In areas
                 For Each p In a.Panes.OfType(Of DockableControlPane)()
                     _manager.ControlPanes.Add(p)
+                Next
+                For Each g In a.Panes.OfType(Of DockableGroupPane)()
+                    For Each p In g.Panes.OfType(Of DockableControlPane)()
+                        _manager.ControlPanes.Add(p)
+                    Next
                 Next
             Next
         End Sub

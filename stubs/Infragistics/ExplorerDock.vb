@@ -560,7 +560,7 @@ Namespace Infragistics.Win.UltraWinDock
         Public Sub Close()
             Closed = True
         End Sub
-        Public Sub Show()
+        Public Overrides Sub Show()
             Closed = False
         End Sub
     End Class

@@ -541,6 +541,9 @@ Namespace Infragistics.Win.UltraWinGrid
             MyBase.Add(c)
             Return c
         End Function
+        Public Shadows Function GetEnumerator() As ColumnEnumerator
+            Return New ColumnEnumerator(List)
+        End Function
     End Class
 
     Public Class ColumnHeader
@@ -903,6 +906,13 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim c = Shown
             If c IsNot Nothing Then c.DataGridView.InvalidateCell(c)
         End Sub
+        ''' <summary>True while this cell is the grid's current cell.</summary>
+        Public ReadOnly Property Activated As Boolean
+            Get
+                Dim c = Shown
+                Return c IsNot Nothing AndAlso c.DataGridView.CurrentCell Is c
+            End Get
+        End Property
     End Class
 
     Public Class CellsCollection
@@ -1004,6 +1014,12 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property IsGroupByRow As Boolean
             Get
                 Return False
+            End Get
+        End Property
+        ''' <summary>The text of a group-by row; a data row has none.</summary>
+        Public ReadOnly Property Description As String
+            Get
+                Return ""
             End Get
         End Property
         Public ReadOnly Property IsAddRow As Boolean

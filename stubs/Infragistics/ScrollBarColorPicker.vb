@@ -57,6 +57,12 @@ Namespace Infragistics.Win.UltraWinScrollBar
     ''' <summary>A horizontal scroll bar (Value, Scroll, ValueChanged are the Windows Forms ones).</summary>
     Public Class UltraScrollBar
         Inherits HScrollBar
+        Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Sub New()
             LargeChange = 1
             ScrollBarInfo = New ScrollBarInfo(Me)

@@ -48,6 +48,8 @@ Public Class ExchangeRates
         ' The contracts' items (048): a contract's document and its foreign-currency payments.
         UkoncenyDoklad = Agreement
         Zahraniční_platby = Payment
+        ' The supplier orders of the statistics (041).
+        DODAVATELSKE_FAKTURY = BuyInvoice
     End Enum
 
     ''' <summary>

@@ -299,6 +299,7 @@ Public Class IxleZaGrid
             WithQuantityFormat = Decimal3
             ZakladniMena = Currency
             ZARADIT = NoFormat
+            Float = Number
         End Enum
         Public Property SummaryType As SummaryType = SummaryType.Sum
         Public Property ColumnKey As String = ""

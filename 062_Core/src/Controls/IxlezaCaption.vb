@@ -87,6 +87,7 @@ Partial Public Class IxlezaCaption
         ZacatekAktualnihoMesice = Mesic
         ZacatekMesice = Mesic
         ZacatekMesicePredchoziRok = PredchoziMesic
+        ThisQuarter = Kvartal
     End Enum
 
     ''' <summary>Kolik řádků seznam načte (0 = všechny).</summary>

@@ -254,6 +254,13 @@ Public Class User
         ''' <summary>Vydane doklady (052 ctlDoklady) a vydejky (052 ctlVydejky).</summary>
         Dobropisy = 16
         SKL_Vydejky = 15
+        ' Sekce statistik (041).
+        CRM = ktCRM
+        Partner = Partneri
+        PartnersDoklady = Doklady
+        sklad = KartotekaSkladu
+        OrderProdukty = 17
+        Statistiky = 18
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -492,5 +499,10 @@ Public Class User
     End Property
 #End Region
 
+
+    ''' <summary>Omezeni podle role v sekci Sekce bez sloupcu dotazu (statistiky 041): bez sloupcu neni co omezit, text je prazdny.</summary>
+    Public Shared Function SQL_ByUserRoleFilter(ByVal Pouzit As Boolean, ByVal Sekce As RoleSectionFilter) As String
+        Return SQL_ByUserRoleFilter(Pouzit, Sekce, "", "", "", "")
+    End Function
 End Class
 End Namespace

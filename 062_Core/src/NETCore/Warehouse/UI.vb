@@ -85,5 +85,22 @@ Public Class UI
         End Try
     End Function
 
+
+    ''' <summary>ID nearchivovanych skladu podle cisla; s JenHlavni jen hlavni sklady (bez ID_Parent).</summary>
+    Public Shared Function ListOfWarehouse(Optional ByVal JenHlavni As Boolean = False) As List(Of Integer)
+        Dim Result As New List(Of Integer)
+        Dim cm As New SqlCommand("SELECT ID FROM PROVOZOVNY_CIS_Sklady WHERE isnull(Archivace,0)=0 AND (@Jen=0 OR isnull(ID_Parent,-1)<1) ORDER BY Number, ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Jen", If(JenHlavni, 1, 0))
+            Using rd As SqlDataReader = cm.ExecuteReader
+                While rd.Read
+                    Result.Add(CInt(rd("ID")))
+                End While
+            End Using
+        Finally
+            Database.Close(cm)
+        End Try
+        Return Result
+    End Function
 End Class
 End Namespace

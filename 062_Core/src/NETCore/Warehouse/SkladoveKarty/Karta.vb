@@ -118,5 +118,11 @@ Public Class Karta
         End Try
     End Function
 
+
+    ''' <summary>Zapise minimalni a maximalni stav karty; Zdroj rika, odkud zmena prisla.</summary>
+    Public Shared Sub SetMinimumMaximum(ByVal IDKarta As Integer, ByVal Minimum As Double, ByVal Maximum As Double, ByVal Zdroj As GlobalEnums.ChangeHistorySourceType)
+        MinimumMJ(IDKarta) = Minimum
+        MaximumMJ(IDKarta) = Maximum
+    End Sub
 End Class
 End Namespace

@@ -58,5 +58,48 @@ Public Class Skupina
             Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>Minimalni stav karet skupiny IDSkupina ve skladu IDSklad (SKLAD_Karty.MJ_Minimum).</summary>
+    Public Shared Property Minimum(ByVal IDSkupina As Integer, ByVal IDSklad As Integer) As Double
+        Get
+            Return StavKaret(IDSkupina, IDSklad, "MJ_Minimum")
+        End Get
+        Set(ByVal Value As Double)
+            NastavitKarty(IDSkupina, IDSklad, "MJ_Minimum", Value)
+        End Set
+    End Property
+
+    ''' <summary>Maximalni stav karet skupiny IDSkupina ve skladu IDSklad (SKLAD_Karty.MJ_Maximum).</summary>
+    Public Shared Property Maximum(ByVal IDSkupina As Integer, ByVal IDSklad As Integer) As Double
+        Get
+            Return StavKaret(IDSkupina, IDSklad, "MJ_Maximum")
+        End Get
+        Set(ByVal Value As Double)
+            NastavitKarty(IDSkupina, IDSklad, "MJ_Maximum", Value)
+        End Set
+    End Property
+
+    Private Shared Function StavKaret(ByVal IDSkupina As Integer, ByVal IDSklad As Integer, ByVal Sloupec As String) As Double
+        Dim cm As New SqlCommand("SELECT max(SKLAD_Karty." & Sloupec & ") FROM SKLAD_Karty JOIN SKLAD_Produkty ON SKLAD_Produkty.ID=SKLAD_Karty.ID_Produkt WHERE SKLAD_Produkty.ID_Parent=@Skupina AND SKLAD_Karty.ID_Sklad=@Sklad", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
+            cm.Parameters.AddWithValue("@Sklad", IDSklad)
+            Return Val(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Private Shared Sub NastavitKarty(ByVal IDSkupina As Integer, ByVal IDSklad As Integer, ByVal Sloupec As String, ByVal Value As Double)
+        Dim cm As New SqlCommand("UPDATE SKLAD_Karty SET " & Sloupec & "=@Value WHERE ID_Sklad=@Sklad AND ID_Produkt IN (SELECT ID FROM SKLAD_Produkty WHERE ID_Parent=@Skupina)", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Value", Value)
+            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
+            cm.Parameters.AddWithValue("@Sklad", IDSklad)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
 End Class
 End Namespace

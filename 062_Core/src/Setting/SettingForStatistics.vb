@@ -1,0 +1,21 @@
+Namespace Setting
+''' <summary>
+''' Nastaveni statistik (041), radek Z_SYSTEM_GLOBAL_SETTING 300041001.
+''' </summary>
+Public Class SettingForStatistics
+    ''' <summary>
+    ''' Prehled (PREHLED_ZBOZI) nabizi specialni statistiky prodeju (PL); chybejici radek = ne.
+    ''' </summary>
+    Public Shared ReadOnly Property ShowSpecialStatisticSalesOfGoodsPL() As Boolean
+        Get
+            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@ID", 300041001)
+                Return Val(Cmd.ExecuteScalar & "") = 1
+            Finally
+                NETCore.Database.Close(Cmd)
+            End Try
+        End Get
+    End Property
+End Class
+End Namespace
