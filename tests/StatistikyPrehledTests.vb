@@ -83,8 +83,11 @@ Public Class StatistikyPrehledTests
         Return Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(f, "TabSestavy")
     End Function
 
-    ''' <summary>Runs Action and answers every message box it shows with OK; returns their texts.</summary>
-    Private Shared Function Hlaseni(Action As Action) As List(Of String)
+    ''' <summary>
+    ''' Runs Action and answers every modal window it shows with OK, after Krok has filled it;
+    ''' returns the message boxes' texts.
+    ''' </summary>
+    Private Shared Function Hlaseni(Action As Action, Optional Krok As Action(Of Form) = Nothing) As List(Of String)
         Dim Texts As New List(Of String)
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
@@ -92,6 +95,7 @@ Public Class StatistikyPrehledTests
                                       If Dlg Is Nothing Then Return
                                       Dim Fields = Dlg.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String))
                                       Texts.Add(String.Join(" ", Fields.Select(Function(x) CStr(x.GetValue(Dlg)))))
+                                      If Krok IsNot Nothing Then Krok(Dlg)
                                       Dlg.DialogResult = DialogResult.OK
                                   End Sub
             Tick.Start()
@@ -140,6 +144,29 @@ Public Class StatistikyPrehledTests
         End Using
         ' The first check registered the report under its name for the rights' management.
         Assert.Equal("SKLAD - Přehled košíků", Value("SELECT Nazev FROM USERS_AdvancedAccess WHERE GUID=N'" & IxleZa.Statistiky.sklad_PrehledKosiku.sGUID & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub Restrictions_GrantTheReportToAUser()
+        ' The report's Oprávnění lists the users' rights to it; Nový grants one.
+        Dim Uzivatel = Insert("UZIVATELE", "INSERT INTO UZIVATELE (Jmeno, Prijmeni, Je_Uzivatel) VALUES (N'Statistik', N'Čtyřicetjedna', 1)")
+        Made.Add("DELETE FROM USERS_AdvancedAccess_Prava WHERE ID_Uzivatel=" & Uzivatel)
+        Using f = Otevrit()
+            Klik(f, "90")
+            Find(Of ToolStrip)(Zalozky(f).Tabs("90").TabPage, "Nastroje").Items("BtnRestrictions").PerformClick()
+            Using Sprava = Application.OpenForms.OfType(Of Core.NETCore.Users.AdvancedAccess.FrmAdvancedAccess).Single
+                Application.DoEvents()
+                Hlaseni(Sub() Find(Of ToolStrip)(Sprava, "Nastroje").Items("BtnNovy").PerformClick(),
+                        Sub(Dlg)
+                            CType(Dlg.Controls.Find("ID_Uzivatel", True)(0), ComboBox).SelectedValue = Uzivatel
+                            CType(Dlg.Controls.Find("Typ", True)(0), ComboBox).SelectedValue = 0
+                        End Sub)
+                Dim Grd = Find(Of UltraGrid)(Sprava, "Grd")
+                Dim r = Enumerable.Range(0, Grd.Rows.Count).Select(Function(i) Grd.Rows(i)).Single(Function(x) CInt(x.Cells("ID_Uzivatel").Value) = Uzivatel)
+                Assert.Equal("Zobrazení", r.Cells("Pravo").Value)
+            End Using
+        End Using
+        Assert.Equal(0, CInt(Value("SELECT Typ FROM USERS_AdvancedAccess_Prava WHERE ID_Uzivatel=" & Uzivatel & " AND GUID=N'" & IxleZa.Statistiky.sklad_PrehledKosiku.sGUID & "'")))
     End Sub
 
     <Fact>

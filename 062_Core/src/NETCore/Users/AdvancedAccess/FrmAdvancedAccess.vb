@@ -36,7 +36,7 @@ Public Class FrmAdvancedAccess
 
     Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
         Return New List(Of EditorZaznamu.Pole) From {
-            New EditorZaznamu.Pole("ID_Uzivatel", "Uživatel", EditorZaznamu.TypPole.Vyber, "SELECT ID, isnull(Prijmeni,'') + ' ' + isnull(Jmeno,'') FROM UZIVATELE ORDER BY Prijmeni") With {.Povinne = True},
+            New EditorZaznamu.Pole("ID_Uzivatel", "Uživatel", EditorZaznamu.TypPole.Vyber, "SELECT ID, isnull(Prijmeni,'') + ' ' + isnull(Jmeno,'') AS Uzivatel FROM UZIVATELE ORDER BY Prijmeni") With {.Povinne = True},
             New EditorZaznamu.Pole("Typ", "Oprávnění", EditorZaznamu.TypPole.Vyber) With {.Polozky = iDruhy, .Povinne = True}}
     End Function
 
