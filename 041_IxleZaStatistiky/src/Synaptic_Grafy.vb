@@ -657,12 +657,12 @@ Public Class Synaptic_Grafy
 
     Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
         Try
-            Dim Page As New Printing.PageSettings
+            Dim Page As New Drawing.Printing.PageSettings
             ' Margins are in hundredths of an inch, so 10 is 0.1 inch on each side.
-            Page.Margins = New Printing.Margins(10, 10, 10, 10)
+            Page.Margins = New Drawing.Printing.Margins(10, 10, 10, 10)
             Page.Landscape = True
             Page.Color = True
-            Dim PSetting As New Printing.PrinterSettings
+            Dim PSetting As New Drawing.Printing.PrinterSettings
             Dim Print As New PrintDialog()
 
             ' The dialog edits PSetting itself, so the printer chosen there is the one passed to

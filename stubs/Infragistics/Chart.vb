@@ -11,6 +11,9 @@ Namespace Infragistics.UltraChart.Shared.Styles
     Public Enum AxisLabelLayoutBehaviors
         None = 0 : Auto : UseCollection
     End Enum
+    Public Enum AxisItemLabelFormat
+        None = 0 : ItemLabel : DataValue
+    End Enum
     Public Enum AxisRangeType
         Automatic = 0 : Custom
     End Enum
@@ -40,7 +43,7 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Horizontal = 0 : VerticalLeftFacing : VerticalRightFacing : Custom
     End Enum
     Public Enum TooltipStyle
-        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent : Template : FormattedValue
+        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent : Template : FormattedValue : DataValueWithSeriesLabel
     End Enum
     Public Enum ChartType
         LineChart = 0 : ColumnChart : BarChart : AreaChart : PieChart : LineChart3D : ColumnChart3D : BarChart3D : AreaChart3D : PieChart3D : Stack3DColumnChart : Stack3DBarChart : HeatMapChart3D
@@ -86,6 +89,9 @@ Namespace Infragistics.Win.UltraWinChart
     Public Class ChartAxisLabels
         Inherits ChartSeriesLabels
         Public Property ItemFormatString As String = ""
+        Public Property ItemFormat As AxisItemLabelFormat
+        Public Property OrientationAngle As Integer
+        Public Property Flip As Boolean
         Public ReadOnly Property SeriesLabels As New ChartSeriesLabels
     End Class
     Public Class ChartMarginValue
@@ -148,6 +154,12 @@ Namespace Infragistics.Win.UltraWinChart
     Public Class ChartDataAppearance
         Public Property SwapRowsAndColumns As Boolean
         Public Property ZeroAligned As Boolean
+        ''' <summary>Columns of the bound table that the chart leaves out.</summary>
+        Friend ReadOnly Excluded As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        ''' <summary>Draws the bound table's column Name (Include) or leaves it out.</summary>
+        Public Sub IncludeColumn(Name As String, Include As Boolean)
+            If Include Then Excluded.Remove(Name) Else Excluded.Add(Name)
+        End Sub
     End Class
     Public Class ChartEffects
         Public ReadOnly Property Effects As New List(Of Object)
@@ -162,6 +174,7 @@ Namespace Infragistics.Win.UltraWinChart
         Public Property Visible As Boolean
     End Class
     Public Class ChartTitle
+        Public Property HorizontalAlign As StringAlignment
         Public Property Orientation As TextOrientation
         Public Property FontColor As Color = Color.Black
         Public Property Text As String = ""
@@ -270,6 +283,7 @@ Namespace Infragistics.Win.UltraWinChart
                 Dim Label As String = ""
                 Dim Values As New List(Of Double)
                 For Each c As DataColumn In dt.Columns
+                    If Data.Excluded.Contains(c.ColumnName) Then Continue For
                     If c.DataType Is GetType(String) Then
                         If Label.Length = 0 Then Label = r(c) & ""
                     ElseIf IsDBNull(r(c)) Then
@@ -289,7 +303,7 @@ Namespace Infragistics.Win.UltraWinChart
             Dim Top As Integer = 4
             If TitleTop.Visible AndAlso TitleTop.Text.Length > 0 Then
                 Using b As New SolidBrush(TitleTop.FontColor)
-                    g.DrawString(TitleTop.Text, Font, b, 4, 2)
+                    g.DrawString(TitleTop.Text, Font, b, New RectangleF(4, 2, Math.Max(1, Width - 8), Font.Height + 2), New StringFormat With {.Alignment = TitleTop.HorizontalAlign})
                 End Using
                 Top += Font.Height + 4
             End If
@@ -374,7 +388,7 @@ Namespace Infragistics.Win.UltraWinChart
             Dim dt As DataTable = TryCast(iDataSource, DataTable)
             If dt Is Nothing AndAlso TypeOf iDataSource Is DataView Then dt = DirectCast(iDataSource, DataView).Table
             If Points.Count = 0 OrElse dt Is Nothing Then Return Nothing
-            Dim Names = dt.Columns.Cast(Of DataColumn).Where(Function(c) c.DataType IsNot GetType(String)).Select(Function(c) c.ColumnName).ToList
+            Dim Names = dt.Columns.Cast(Of DataColumn).Where(Function(c) c.DataType IsNot GetType(String) AndAlso Not Data.Excluded.Contains(c.ColumnName)).Select(Function(c) c.ColumnName).ToList
             Dim Max As Double = Math.Max(1, Points.SelectMany(Function(x) x.Value).DefaultIfEmpty(0).Max)
             Dim Top As Integer = If(TitleTop.Visible AndAlso TitleTop.Text.Length > 0, Font.Height + 8, 4)
             Dim Area As New Rectangle(4, Top, Math.Max(1, Width - 8), Math.Max(1, Height - Top - 4))

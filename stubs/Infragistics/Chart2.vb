@@ -43,6 +43,8 @@ Namespace Infragistics.Win.UltraWinChart
     ''' <summary>Scroll and zoom of an axis: kept, the chart shows the whole range.</summary>
     Public Class ChartScrollScale
         Public Property Visible As Boolean
+        Public Property Width As Integer
+        Public Property Height As Integer
         Public Property Scale As Double = 1
         Public Property Scroll As Double
     End Class

@@ -15,21 +15,14 @@ Namespace Infragistics.Win.UltraWinDock
     End Class
 
     Public Class DockAreaPane
-        Inherits DockablePaneBase
+        Inherits DockableGroupPane
         Public Sub New(location As DockedLocation, id As Guid)
             Me.DockedLocation = location
         End Sub
         Public ReadOnly Property DockedLocation As DockedLocation
-        Public Property ChildPaneStyle As ChildPaneStyle
-        Public ReadOnly Property Panes As New List(Of DockablePaneBase)
         Public Property DockedBefore As Guid
         Public Property SelectedTabIndex As Integer
         Public Property FloatingLocation As Point
-        Public Overrides Sub Show()
-            For Each p In Panes
-                p.Show()
-            Next
-        End Sub
     End Class
 
     ''' <summary>The dock areas of a manager; their control panes join the manager's ControlPanes.</summary>

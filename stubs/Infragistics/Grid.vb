@@ -675,6 +675,11 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property MinWidth As Integer
         Public Property MaxWidth As Integer
         Public Property MaskInput As String
+        Public Property MaskDataMode As Global.Infragistics.Win.UltraWinMaskedEdit.MaskMode
+        Public Property MaskDisplayMode As Global.Infragistics.Win.UltraWinMaskedEdit.MaskMode
+        Public Property PromptChar As Char = "_"c
+        ''' <summary>The control that edits the column's cells: kept, the cells edit as text.</summary>
+        Public Property EditorControl As Control
         Public Property AutoSizeMode As ColumnAutoSizeMode
         Public Property SortIndicator As SortIndicator
         Public Property NullText As String = ""

@@ -261,6 +261,7 @@ Public Class User
         sklad = KartotekaSkladu
         OrderProdukty = 17
         Statistiky = 18
+        Nakup = 19
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
