@@ -57,3 +57,32 @@ CREATE TABLE SKLAD_CIS_Kosik_Stavy (
     Nazev nvarchar(100) NULL
 )
 GO
+
+-- The movement of a document item (1 receipt, 2 issue) that the turnover reports sum.
+ALTER TABLE DOKLADY_Polozky ADD ID_DruhPohybu int NULL
+GO
+
+-- The telephone exchange's lines and its call log, as the call reports (telefony_*) and the
+-- employees' turnover (obrat_Zamestanci: answered incoming calls, ID_Smer 1 and id_Vyhodnoceni 1)
+-- read them.
+CREATE TABLE NETCOM_PhoneLines (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Line_Name nvarchar(100) NULL
+)
+GO
+
+CREATE TABLE NETCOM_PhoneLines_Log (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Line int NULL,
+    ID_User int NULL,
+    ID_Kontakt int NULL,
+    ID_Smer int NULL,
+    id_Vyhodnoceni int NULL,
+    CallerID nvarchar(50) NULL,
+    RingStart datetime NULL,
+    DialStart datetime NULL,
+    CallStart datetime NULL,
+    CallTimeSeconds int NULL,
+    Poznamka nvarchar(500) NULL
+)
+GO

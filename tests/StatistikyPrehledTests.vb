@@ -170,6 +170,42 @@ Public Class StatistikyPrehledTests
     End Sub
 
     <Fact>
+    Public Sub ObratZamestancu_SumsTheSellersIssuesAndChartsThem()
+        ' Report 50: a seller's turnover is the sum of his issued lines this month, without
+        ' cancelled documents; Graf puts each seller's turnover into the chart tab.
+        Dim Prodejci = {Insert("UZIVATELE", "INSERT INTO UZIVATELE (Jmeno, Prijmeni, Je_Uzivatel) VALUES (N'Prodejce', N'A041', 1)"),
+                        Insert("UZIVATELE", "INSERT INTO UZIVATELE (Jmeno, Prijmeni, Je_Uzivatel) VALUES (N'Prodejce', N'B041', 1)")}
+        Vydej(Prodejci(0), 100, 0)
+        Vydej(Prodejci(0), 50, 0)
+        Vydej(Prodejci(0), 1000, 1)
+        Vydej(Prodejci(1), 250, 0)
+        Using f = Otevrit()
+            Klik(f, "50")
+            Dim Sestava = Zalozky(f).Tabs("50").TabPage.Controls(0)
+            Dim Hledat = Find(Of Core.AXFindBar)(Sestava, "AxFindBar1")
+            Hledat.UCTRok = Now.Year
+            Hledat.UCTMesic = Now.Month
+            Find(Of Button)(Hledat, "BtnFind").PerformClick()
+            Dim Grd = Find(Of UltraGrid)(Sestava, "Grd")
+            Dim Obrat = Function(ID As Integer) CDbl(Enumerable.Range(0, Grd.Rows.Count).Select(Function(i) Grd.Rows(i)).Single(Function(r) CInt(r.Cells("ID").Value) = ID).Cells("Obrat").Value)
+            Assert.Equal(150.0, Obrat(Prodejci(0)))
+            Assert.Equal(250.0, Obrat(Prodejci(1)))
+            Dim Bar = DirectCast(Sestava.GetType.GetProperty("UltraToolbarsManager1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Sestava), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+            GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Bar.Tools("Graf")})
+            Application.DoEvents()
+            Dim Data = CType(Find(Of Infragistics.Win.UltraWinChart.UltraChart)(Sestava, "UC").DataSource, DataTable)
+            Assert.Equal(150.0, CDbl(Data.Rows(0)("A041 Prodejce_" & Prodejci(0))))
+            Assert.Equal(250.0, CDbl(Data.Rows(0)("B041 Prodejce_" & Prodejci(1))))
+        End Using
+    End Sub
+
+    ''' <summary>An issue (stock document 2, a kind counted in statistics) of one line sold by Prodejce.</summary>
+    Private Sub Vydej(Prodejce As Integer, Castka As Double, Storno As Integer)
+        Dim Doklad = Insert("DOKLADY_Prijemky", "INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, ID_DruhVydeje, Je_Storno) VALUES (2, getdate(), 1, " & Storno & ")")
+        Insert("DOKLADY_Polozky", "INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_DruhPohybu, ID_Prodejce, Mnozstvi_Vydej, Cena_Celkem_PoSleve) VALUES (" & Doklad & ", 1, 2, " & Prodejce & ", 1, " & Castka & ")")
+    End Sub
+
+    <Fact>
     Public Sub SpecialReports_ShowOnlyWithTheirSetting()
         Using f = Otevrit()
             Assert.False(Find(Of UltraExplorerBar)(f, "IFormNavigator1").Groups.Exists("Speciální"))
