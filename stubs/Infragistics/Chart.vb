@@ -11,6 +11,9 @@ Namespace Infragistics.UltraChart.Shared.Styles
     Public Enum AxisLabelLayoutBehaviors
         None = 0 : Auto : UseCollection
     End Enum
+    Public Enum AxisItemLabelFormat
+        None = 0 : ItemLabel : DataValue
+    End Enum
     Public Enum AxisRangeType
         Automatic = 0 : Custom
     End Enum
@@ -21,7 +24,7 @@ Namespace Infragistics.UltraChart.Shared.Styles
         XAxisValues = 0 : XSeries : YAxisValues : YSeries : ChartAndLegend : Primary : ItemLabels : VariesBySeries : Row : RowData : DefaultData : CategorySeries : XDateTimeYValue : List
     End Enum
     Public Enum ColorModels
-        LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style : LinearStart
+        LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style : LinearStart : LinearRandom : Random : WireFrame
     End Enum
     Public Enum ColorScaling
         None = 0 : Increasing : Decreasing : Random : Oscillating : Series : EntirePalette
@@ -40,10 +43,10 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Horizontal = 0 : VerticalLeftFacing : VerticalRightFacing : Custom
     End Enum
     Public Enum TooltipStyle
-        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent : Template : FormattedValue
+        None = 0 : ToolTipYValue : DataValue : SeriesLabelWithItemLabelWithValue : Custom : [Default] : DataValue_Item : LabelPlusDataValue : Series : Percent : Template : FormattedValue : DataValueWithSeriesLabel
     End Enum
     Public Enum ChartType
-        LineChart = 0 : ColumnChart : BarChart : AreaChart : PieChart
+        LineChart = 0 : ColumnChart : BarChart : AreaChart : PieChart : LineChart3D : ColumnChart3D : BarChart3D : AreaChart3D : PieChart3D : Stack3DColumnChart : Stack3DBarChart : HeatMapChart3D
     End Enum
 End Namespace
 
@@ -86,6 +89,9 @@ Namespace Infragistics.Win.UltraWinChart
     Public Class ChartAxisLabels
         Inherits ChartSeriesLabels
         Public Property ItemFormatString As String = ""
+        Public Property ItemFormat As AxisItemLabelFormat
+        Public Property OrientationAngle As Integer
+        Public Property Flip As Boolean
         Public ReadOnly Property SeriesLabels As New ChartSeriesLabels
     End Class
     Public Class ChartMarginValue
@@ -122,6 +128,13 @@ Namespace Infragistics.Win.UltraWinChart
         Public ReadOnly Property Z As New ChartAxis
         Public ReadOnly Property Z2 As New ChartAxis
     End Class
+    Public Class ChartTransform3D
+        Public Property XRotation As Single
+        Public Property YRotation As Single
+        Public Property ZRotation As Single
+        Public Property Scale As Single = 100
+        Public Property Perspective As Single
+    End Class
     Public Class ChartBorder
         Public Property Color As Color
         Public Property DrawStyle As LineDrawStyle
@@ -141,6 +154,12 @@ Namespace Infragistics.Win.UltraWinChart
     Public Class ChartDataAppearance
         Public Property SwapRowsAndColumns As Boolean
         Public Property ZeroAligned As Boolean
+        ''' <summary>Columns of the bound table that the chart leaves out.</summary>
+        Friend ReadOnly Excluded As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        ''' <summary>Draws the bound table's column Name (Include) or leaves it out.</summary>
+        Public Sub IncludeColumn(Name As String, Include As Boolean)
+            If Include Then Excluded.Remove(Name) Else Excluded.Add(Name)
+        End Sub
     End Class
     Public Class ChartEffects
         Public ReadOnly Property Effects As New List(Of Object)
@@ -155,6 +174,7 @@ Namespace Infragistics.Win.UltraWinChart
         Public Property Visible As Boolean
     End Class
     Public Class ChartTitle
+        Public Property HorizontalAlign As StringAlignment
         Public Property Orientation As TextOrientation
         Public Property FontColor As Color = Color.Black
         Public Property Text As String = ""
@@ -199,6 +219,10 @@ Namespace Infragistics.Win.UltraWinChart
         Public ReadOnly Property TitleRight As New ChartTitle
         Public ReadOnly Property Tooltips As New ChartTooltips
         Public Property ChartType As ChartType
+        ''' <summary>Rotation and zoom of the 3D types: kept, the chart is drawn flat.</summary>
+        Public ReadOnly Property Transform3D As New ChartTransform3D
+        ''' <summary>Text drawn when there is no data to draw.</summary>
+        Public Property EmptyChartText As String = ""
         Public Property BorderStyle As System.Windows.Forms.BorderStyle
         Public Property TextRenderingHint As System.Drawing.Text.TextRenderingHint
 
@@ -236,6 +260,14 @@ Namespace Infragistics.Win.UltraWinChart
             End Get
         End Property
 
+        ''' <summary>Prints the chart on the printer and page that the settings name.</summary>
+        Public Sub PrintChart(Printer As System.Drawing.Printing.PrinterSettings, Page As System.Drawing.Printing.PageSettings)
+            Dim d = PrintDocument
+            d.PrinterSettings = Printer
+            d.DefaultPageSettings = Page
+            d.Print()
+        End Sub
+
         Public Sub ResetData()
             iDataSource = Nothing
             Invalidate()
@@ -251,6 +283,7 @@ Namespace Infragistics.Win.UltraWinChart
                 Dim Label As String = ""
                 Dim Values As New List(Of Double)
                 For Each c As DataColumn In dt.Columns
+                    If Data.Excluded.Contains(c.ColumnName) Then Continue For
                     If c.DataType Is GetType(String) Then
                         If Label.Length = 0 Then Label = r(c) & ""
                     ElseIf IsDBNull(r(c)) Then
@@ -270,12 +303,21 @@ Namespace Infragistics.Win.UltraWinChart
             Dim Top As Integer = 4
             If TitleTop.Visible AndAlso TitleTop.Text.Length > 0 Then
                 Using b As New SolidBrush(TitleTop.FontColor)
-                    g.DrawString(TitleTop.Text, Font, b, 4, 2)
+                    g.DrawString(TitleTop.Text, Font, b, New RectangleF(4, 2, Math.Max(1, Width - 8), Font.Height + 2), New StringFormat With {.Alignment = TitleTop.HorizontalAlign})
                 End Using
                 Top += Font.Height + 4
             End If
             Dim Points = Series()
-            If Points.Count = 0 Then Exit Sub
+            If Points.Count = 0 Then
+                If EmptyChartText.Length > 0 Then g.DrawString(EmptyChartText, Font, Brushes.Gray, 4, Top)
+                Exit Sub
+            End If
+            Select Case ChartType
+                Case ChartType.ColumnChart, ChartType.ColumnChart3D, ChartType.BarChart, ChartType.BarChart3D, ChartType.Stack3DColumnChart, ChartType.Stack3DBarChart
+                    DrawColumns(g, Points, Top) : Exit Sub
+                Case ChartType.PieChart, ChartType.PieChart3D
+                    DrawPie(g, Points, Top) : Exit Sub
+            End Select
             Dim Max As Double = 0
             For Each p In Points
                 For Each v In p.Value
@@ -295,6 +337,46 @@ Namespace Infragistics.Win.UltraWinChart
             End Using
         End Sub
 
+        ''' <summary>Colour of series s of n, from ColorBegin to ColorEnd with the alpha level.</summary>
+        Private Function SeriesColor(s As Integer, n As Integer) As Color
+            Dim f As Double = If(n <= 1, 0, s / (n - 1))
+            Dim a = ColorModel.ColorBegin, b = ColorModel.ColorEnd
+            Return Color.FromArgb(ColorModel.AlphaLevel, CInt(a.R + (CInt(b.R) - a.R) * f), CInt(a.G + (CInt(b.G) - a.G) * f), CInt(a.B + (CInt(b.B) - a.B) * f))
+        End Function
+
+        ''' <summary>One group of columns a row, one column a value, heights scaled to the largest value.</summary>
+        Private Sub DrawColumns(g As Graphics, Points As List(Of KeyValuePair(Of String, Double())), Top As Integer)
+            Dim Max As Double = Math.Max(1, Points.SelectMany(Function(x) x.Value).DefaultIfEmpty(0).Max)
+            Dim n As Integer = Math.Max(1, Points.Max(Function(x) x.Value.Length))
+            Dim Area As New Rectangle(4, Top, Math.Max(1, Width - 8), Math.Max(1, Height - Top - 4))
+            Dim GroupW As Single = CSng(Area.Width / Points.Count)
+            Dim ColW As Single = Math.Max(1, GroupW * 0.8F / n)
+            For i As Integer = 0 To Points.Count - 1
+                For s As Integer = 0 To Points(i).Value.Length - 1
+                    Dim h As Single = CSng(Math.Max(0, Points(i).Value(s)) / Max * Area.Height)
+                    Using br As New SolidBrush(SeriesColor(s, n))
+                        g.FillRectangle(br, Area.Left + GroupW * i + GroupW * 0.1F + ColW * s, Area.Bottom - h, ColW, h)
+                    End Using
+                Next
+            Next
+        End Sub
+
+        ''' <summary>The rows' first values as slices of a circle.</summary>
+        Private Sub DrawPie(g As Graphics, Points As List(Of KeyValuePair(Of String, Double())), Top As Integer)
+            Dim Values = Points.Select(Function(x) If(x.Value.Length > 0, Math.Max(0, x.Value(0)), 0)).ToList
+            Dim Sum As Double = Values.Sum
+            If Sum <= 0 Then Exit Sub
+            Dim d As Integer = Math.Max(1, Math.Min(Width - 8, Height - Top - 4))
+            Dim Start As Single = 0
+            For i As Integer = 0 To Values.Count - 1
+                Dim Sweep As Single = CSng(Values(i) / Sum * 360)
+                Using br As New SolidBrush(SeriesColor(i, Values.Count))
+                    g.FillPie(br, 4, Top, d, d, Start, Sweep)
+                End Using
+                Start += Sweep
+            Next
+        End Sub
+
         Public Event DataItemOver As Global.Infragistics.UltraChart.Shared.Events.ChartDataEventHandler
         Public Event DataItemOut As Global.Infragistics.UltraChart.Shared.Events.ChartDataEventHandler
         Public Event ChartDataClicked As Global.Infragistics.UltraChart.Shared.Events.ChartDataEventHandler
@@ -306,7 +388,7 @@ Namespace Infragistics.Win.UltraWinChart
             Dim dt As DataTable = TryCast(iDataSource, DataTable)
             If dt Is Nothing AndAlso TypeOf iDataSource Is DataView Then dt = DirectCast(iDataSource, DataView).Table
             If Points.Count = 0 OrElse dt Is Nothing Then Return Nothing
-            Dim Names = dt.Columns.Cast(Of DataColumn).Where(Function(c) c.DataType IsNot GetType(String)).Select(Function(c) c.ColumnName).ToList
+            Dim Names = dt.Columns.Cast(Of DataColumn).Where(Function(c) c.DataType IsNot GetType(String) AndAlso Not Data.Excluded.Contains(c.ColumnName)).Select(Function(c) c.ColumnName).ToList
             Dim Max As Double = Math.Max(1, Points.SelectMany(Function(x) x.Value).DefaultIfEmpty(0).Max)
             Dim Top As Integer = If(TitleTop.Visible AndAlso TitleTop.Text.Length > 0, Font.Height + 8, 4)
             Dim Area As New Rectangle(4, Top, Math.Max(1, Width - 8), Math.Max(1, Height - Top - 4))

@@ -10,16 +10,19 @@ Namespace Infragistics.Win.UltraWinDock
 
     Public MustInherit Class DockablePaneBase
         Public Property Size As Size
+        ''' <summary>Shows the pane's controls again.</summary>
+        Public MustOverride Sub Show()
     End Class
 
     Public Class DockAreaPane
-        Inherits DockablePaneBase
+        Inherits DockableGroupPane
         Public Sub New(location As DockedLocation, id As Guid)
             Me.DockedLocation = location
         End Sub
         Public ReadOnly Property DockedLocation As DockedLocation
-        Public Property ChildPaneStyle As ChildPaneStyle
-        Public ReadOnly Property Panes As New List(Of DockablePaneBase)
+        Public Property DockedBefore As Guid
+        Public Property SelectedTabIndex As Integer
+        Public Property FloatingLocation As Point
     End Class
 
     ''' <summary>The dock areas of a manager; their control panes join the manager's ControlPanes.</summary>
@@ -34,6 +37,11 @@ Namespace Infragistics.Win.UltraWinDock
             For Each a In areas
                 For Each p In a.Panes.OfType(Of DockableControlPane)()
                     _manager.ControlPanes.Add(p)
+                Next
+                For Each g In a.Panes.OfType(Of DockableGroupPane)()
+                    For Each p In g.Panes.OfType(Of DockableControlPane)()
+                        _manager.ControlPanes.Add(p)
+                    Next
                 Next
             Next
         End Sub

@@ -541,6 +541,9 @@ Namespace Infragistics.Win.UltraWinGrid
             MyBase.Add(c)
             Return c
         End Function
+        Public Shadows Function GetEnumerator() As ColumnEnumerator
+            Return New ColumnEnumerator(List)
+        End Function
     End Class
 
     Public Class ColumnHeader
@@ -672,6 +675,11 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property MinWidth As Integer
         Public Property MaxWidth As Integer
         Public Property MaskInput As String
+        Public Property MaskDataMode As Global.Infragistics.Win.UltraWinMaskedEdit.MaskMode
+        Public Property MaskDisplayMode As Global.Infragistics.Win.UltraWinMaskedEdit.MaskMode
+        Public Property PromptChar As Char = "_"c
+        ''' <summary>The control that edits the column's cells: kept, the cells edit as text.</summary>
+        Public Property EditorControl As Control
         Public Property AutoSizeMode As ColumnAutoSizeMode
         Public Property SortIndicator As SortIndicator
         Public Property NullText As String = ""
@@ -903,6 +911,13 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim c = Shown
             If c IsNot Nothing Then c.DataGridView.InvalidateCell(c)
         End Sub
+        ''' <summary>True while this cell is the grid's current cell.</summary>
+        Public ReadOnly Property Activated As Boolean
+            Get
+                Dim c = Shown
+                Return c IsNot Nothing AndAlso c.DataGridView.CurrentCell Is c
+            End Get
+        End Property
     End Class
 
     Public Class CellsCollection
@@ -1004,6 +1019,12 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property IsGroupByRow As Boolean
             Get
                 Return False
+            End Get
+        End Property
+        ''' <summary>The text of a group-by row; a data row has none.</summary>
+        Public ReadOnly Property Description As String
+            Get
+                Return ""
             End Get
         End Property
         Public ReadOnly Property IsAddRow As Boolean
