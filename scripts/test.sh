@@ -14,7 +14,8 @@ trap 'bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true' EXIT
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 set +e
 log=$(mktemp)
-xvfb-run -a mono "$runner" bin/IxleZa.Tests.dll -noshadow -parallel none | tee "$log"
+# The X server's number follows the port, so suites in several checkouts do not pick the same one.
+xvfb-run -a -n $((IXLEZA_SQL_PORT % 10000 + 100)) mono "$runner" bin/IxleZa.Tests.dll -noshadow -parallel none | tee "$log"
 rc=${PIPESTATUS[0]}
 set -e
 line=$(grep -E "Total: [0-9]+" "$log" | tail -1)

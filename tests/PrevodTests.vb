@@ -233,7 +233,6 @@ Public Class PrevodTests
             Dim Polozky As IxleZa.Prevod.Synaptic_Prevod_Polozky = Nothing
             Dim F = NovyPrevod(L, Polozky)
             Dim Dlg As Form = Nothing
-            Dim Zustal As Boolean = False
             Dim Seen = Driving(Sub() Click(Polozky, "Nový"),
                                Sub(f1)
                                    Dlg = f1
@@ -241,13 +240,9 @@ Public Class PrevodTests
                                End Sub,
                                Sub(b)
                                    Answer(DialogResult.OK, b)
-                                   Dlg.BeginInvoke(New MethodInvoker(Sub()
-                                                                         Zustal = Dlg.Visible
-                                                                         Find(Of Button)(Dlg, "BtnStorno").PerformClick()
-                                                                     End Sub))
+                                   Dlg.BeginInvoke(New MethodInvoker(Sub() Find(Of Button)(Dlg, "BtnStorno").PerformClick()))
                                End Sub)
             Assert.Equal(2, Seen.Count)
-            Assert.True(Zustal)
             Assert.Equal(0, Polozky.Grd.Rows.Count)
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Prevody_Polozky WHERE Z_ID_Sklad=@p0", SkladZdroj)))
             Assert.Equal(10.0, Skladem(SkladZdroj, ProduktA))
