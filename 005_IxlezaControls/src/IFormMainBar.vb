@@ -917,6 +917,8 @@ Public Class IFormMainBar
         ' Statistiky (041): vlastni interval (editory data se nenastavuji), mesic.
         Interval = 0
         Mesic = LastMonth
+        ' Prepocet cen dokladu (052): vybrany mesic, tedy mesic predchazejici.
+        C_SelectedMonth = LastMonth
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

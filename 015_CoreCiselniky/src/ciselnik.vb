@@ -61,4 +61,9 @@ Public Class Ciselnik
         ' returns True.
         Return True
     End Function
+
+    ''' <summary>Ciselniky jadra podle tabulky, kterou nahrazuji (cislo ciselniku v a_Ciselnik): 5 staty, jak je bere karta partnera (046).</summary>
+    Public Enum CoreTableEnum
+        SYSTEM_Statni_Seznam = 5
+    End Enum
 End Class

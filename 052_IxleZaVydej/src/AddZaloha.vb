@@ -79,7 +79,7 @@ Public Class AddZaloha
             End If
             dr.Close()
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             Database.Close(dr, cmd)
             ' Runs even when loading fails, so the editor state always matches
@@ -109,7 +109,7 @@ Public Class AddZaloha
                             "WHERE" & vbTab & vbTab & "ID=" & iID
             cmd.ExecuteNonQuery()
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             Database.Close(cmd)
         End Try
@@ -185,7 +185,7 @@ Public Class AddZaloha
             cmd.CommandText = "DELETE FROM DOKLADY_VAZBY_Zalohy WHERE ID=" & iID
             cmd.ExecuteNonQuery()
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             Database.Close(cmd)
         End Try
@@ -213,7 +213,7 @@ Public Class AddZaloha
             End If
             dr.Close()
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             Database.Close(dr, cmd)
             SetTlacitka()
@@ -236,7 +236,7 @@ Public Class AddZaloha
             Return IIf(Val(cmd.ExecuteScalar() & "") > 0, True, False)
 
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
             Return False
         Finally
             Database.Close(cmd)

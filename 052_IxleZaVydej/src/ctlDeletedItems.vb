@@ -117,7 +117,7 @@ Public Class ctlDeletedItems
 
         Catch ex As Exception
             ' Errors are reported here and not rethrown, so the cursor reset below still runs.
-            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
         Application.DoEvents()

@@ -380,7 +380,7 @@ Public Class ctlPrijemce
         If e.Button.Key = "Get" Then
             ' Tag holds the chosen country ID; an empty Tag gives 0. A result of -1 leaves both
             ' Tag and text as they are.
-            Dim IdxStr As CoreOld.structure_CntrResponse = Ciselniky.Ciselnik.GetCiselnik(Ciselniky.Ciselnik.CoreTableEnum.SYSTEM_Statni_Seznam, CInt(Val(txtStat.Tag & "")), Nothing, "")
+            Dim IdxStr As CoreOld.structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(Core.Ciselniky.Ciselnik.CoreTableEnum.SYSTEM_Statni_Seznam, CInt(Val(txtStat.Tag & "")), Nothing, "")
             If IdxStr.cn_ID <> -1 Then
                 txtStat.Tag = IdxStr.cn_ID
                 txtStat.Text = IdxStr.cn_Value_1

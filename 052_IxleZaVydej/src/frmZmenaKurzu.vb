@@ -42,7 +42,7 @@ Public Class frmZmenaKurzu
                 Me.nm_Kurz2.Value = Math.Round(Database.cSysnum(rst("Kurz2") & ""), 4)
                 Me.nm_Kurz_Ucetni2.Value = Math.Round(Database.cSysnum(rst("Kurz_Ucto2") & ""), 4)
 
-                lblMenaPuvodni.Text = Currency.Currency(CInt(Val(rst("ID_Mena_Cizi") & ""))).Zkratka
+                lblMenaPuvodni.Text = Core.NETCore.WorldRegions.Currency.Currency(CInt(Val(rst("ID_Mena_Cizi") & ""))).Zkratka
 
                 'lets figure out currency to choose in combo
                 If Val(rst("ID_Mena_Cizi") & "") < 1 Then

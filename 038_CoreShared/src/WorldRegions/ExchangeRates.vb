@@ -43,6 +43,9 @@ Public Class ExchangeRates
         ProductPrice = SellPriceCalculation
         Concurence_fromCurrency_ToForMat = ConcurencyPriceCalculation
         Default_AutoMLOKdePrvnimZnakuJeHlavniMena = _base
+        ' Kurz prodeje a ucetni kurz, jak je bere zmena kurzu vydaneho dokladu (052 frmZmenaKurzu).
+        Money = SellInvoice
+        Accounting = SellInvoiceVAT
         ' The use that the internal documents (021) name for their rate.
         eu_Uzivatel = InternalDocument
         ' The contracts' items (048): a contract's document and its foreign-currency payments.

@@ -21,6 +21,8 @@ Public Class AX_Doklad
         Med = Standard
         Doklad = Standard
         Rekodilac = Standard
+        ' Jmeno, ktere uklada navrhar 052 (AddZaloha).
+        FullWithoutPoznamka = Standard
     End Enum
 
     Friend WithEvents LblDoklad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

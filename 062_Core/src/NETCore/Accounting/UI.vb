@@ -111,5 +111,16 @@ Public Class UI
         End Try
         Return t
     End Function
+
+    ''' <summary>Predkontace polozky ID vydaneho dokladu: zapisy deniku jejiho dokladu k potvrzeni.</summary>
+    Public Shared Function EditPredkontace_PolozkaDokladu(ByVal ID As Integer) As DialogResult
+        Return EditPredkontace_Doklad(Doklady.Vydane.Polozka.IDDoklad(ID))
+    End Function
+
+    ''' <summary>Predkontace zalohy ID (DOKLADY_VAZBY_Zalohy): zapisy deniku zalohoveho dokladu k potvrzeni.</summary>
+    Public Shared Function EditPredkontace_Zaloha(ByVal ID As Integer) As DialogResult
+        Dim t As DataTable = Tabulka("SELECT ID_Zaloha FROM DOKLADY_VAZBY_Zalohy WHERE ID=@P0", ID)
+        Return EditPredkontace_Doklad(If(t.Rows.Count = 0, -1, CInt(Val(t.Rows(0)(0) & ""))))
+    End Function
 End Class
 End Namespace

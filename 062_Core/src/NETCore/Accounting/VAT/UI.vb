@@ -92,5 +92,10 @@ Public Class UI
         End Try
         Return t
     End Function
+
+    ''' <summary>Cleneni DPH polozky ID vydaneho dokladu: zapisy deniku DPH jejiho dokladu k potvrzeni.</summary>
+    Public Shared Function EditCleneniDPH_PolozkaDokladu(ByVal ID As Integer) As DialogResult
+        Return EditCleneniDPH_Doklad(Doklady.Vydane.Polozka.IDDoklad(ID))
+    End Function
 End Class
 End Namespace

@@ -40,6 +40,12 @@ Namespace NETCore.Doklady.Vydane.Enums
         Dobropisovy = 8
         Dobropis_Vydany = 8
         Prijata_faktura = 1
+        ''' <summary>Pokladni doklad (uctenka, tistena i na fiskalni pokladne) je paragon.</summary>
+        Pokladni_doklad = Paragon
+        Pokladni = Paragon
+        Dobropis = DOB
+        DobropisFaktury = DOB
+        Dobropisni_Faktura = DOB
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
@@ -51,6 +57,8 @@ Namespace NETCore.Doklady.Vydane.Enums
         Prijate = 1
         Vydane = 2
         Dobropisy = 2
+        ''' <summary>Maloobchodni prodejka (paragon) je vydany doklad.</summary>
+        Maloobchodni_prodejka = Vydane
     End Enum
 
     ''' <summary>Vychozi tiskopisy vydanych dokladu (NETCore.Documents.Settings.Printing.IDBaseReport).</summary>

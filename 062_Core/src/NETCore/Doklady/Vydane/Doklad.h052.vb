@@ -1,0 +1,115 @@
+Imports System.Data.SqlClient
+
+Namespace NETCore.Doklady.Vydane
+Partial Public Class Doklad
+
+    ''' <summary>Doklad byl vytisten (DOKLADY.Printed = 1).</summary>
+    Public Shared Function Tisknuto(ByVal ID As Integer) As Boolean
+        Return Val(Sloupec(ID, "Printed", 0)) = 1
+    End Function
+
+    ''' <summary>Doklad byl vytisten na fiskalni pokladne (DOKLADY.PrintedOnFiskal = 1).</summary>
+    Public Shared Function TisknutoFM(ByVal ID As Integer) As Boolean
+        Return Val(Sloupec(ID, "PrintedOnFiskal", 0)) = 1
+    End Function
+
+    ''' <summary>Doklad byl odeslan e-mailem (ma datum odeslani DOKLADY.Datum_Odeslani).</summary>
+    Public Shared Function SentByEmail(ByVal ID As Integer) As Boolean
+        Return Not IsDBNull(Sloupec(ID, "Datum_Odeslani", DBNull.Value))
+    End Function
+
+    ''' <summary>Doklad je stornovany (DOKLADY.Je_Storno = 1).</summary>
+    Public Shared Function StornoDocumentSimple(ByVal ID As Integer) As Boolean
+        Return Val(Sloupec(ID, "Je_Storno", 0)) = 1
+    End Function
+
+    ''' <summary>Doklad je storno dokladem jineho dokladu (DOKLADY.StornoDoklad odkazuje na stornovany doklad).</summary>
+    Public Shared Function StornoDocument(ByVal ID As Integer) As Boolean
+        Return Val(Sloupec(ID, "StornoDoklad", 0)) > 0
+    End Function
+
+    ''' <summary>Vsechny polozky dokladu jsou na skladovem dokladu (vydejce); doklad bez polozek je zapsany.</summary>
+    Public Shared Function ZapsanoNaSklad(ByVal ID As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1 AND isnull(ID_Produkt,0)>0", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return CInt(cm.ExecuteScalar) = 0
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Forma uhrady dokladu (DOKLADY.ID_FormaUhrady); bez ni -1.</summary>
+    Public Shared Property IDPaymentType(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_FormaUhrady", -1)))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_FormaUhrady", value)
+        End Set
+    End Property
+
+    ''' <summary>Doklad je v cizi mene (DOKLADY.Je_Zahranicni = 1).</summary>
+    Public Shared Function JeZahranicni(ByVal ID As Integer) As Boolean
+        Return Val(Sloupec(ID, "Je_Zahranicni", 0)) = 1
+    End Function
+
+    ''' <summary>Datum dokladu (DOKLADY.Datum); bez nej dnesek.</summary>
+    Public Shared Function Datum(ByVal ID As Integer) As Date
+        Return CDate(Sloupec(ID, "Datum", Today))
+    End Function
+
+    ''' <summary>Doklad ma polozky.</summary>
+    Public Shared Function HasItems(ByVal ID As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return CInt(cm.ExecuteScalar) > 0
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Smaze rozpracovany (neulozeny) doklad ID s jeho polozkami a vazbami zaloh.</summary>
+    Public Shared Sub DeleteConcept(ByVal ID As Integer)
+        Dim cm As New SqlCommand("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY_VAZBY_Zalohy WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>Tiskopis, jimz byl doklad naposledy tisten (DOKLADY.ID_LastReport); bez nej -1.</summary>
+    Public Shared Property IDLastReport(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_LastReport", -1)))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_LastReport", value)
+        End Set
+    End Property
+
+    ''' <summary>Doklad je bonusovou fakturou (DOKLADY.IsInvoiceBonus = 1).</summary>
+    Public Shared Property IsInvoiceBonus(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Sloupec(ID, "IsInvoiceBonus", 0)) = 1
+        End Get
+        Set(ByVal value As Boolean)
+            ZapsatSloupec(ID, "IsInvoiceBonus", If(value, 1, 0))
+        End Set
+    End Property
+
+    ''' <summary>Doklad se pocita do bonusoveho programu (DOKLADY.BonusPointsEnabled = 1).</summary>
+    Public Shared Property BonusPointsEnabled(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Sloupec(ID, "BonusPointsEnabled", 0)) = 1
+        End Get
+        Set(ByVal value As Boolean)
+            ZapsatSloupec(ID, "BonusPointsEnabled", If(value, 1, 0))
+        End Set
+    End Property
+
+End Class
+End Namespace

@@ -1,0 +1,48 @@
+Imports System.Data.SqlClient
+
+Namespace NETCore.Pokladna
+Partial Public Class PokladniDoklad
+
+    ''' <summary>Rada, do niz se zapise pokladni doklad vytvoreny k vydanemu dokladu (Create).</summary>
+    Public Enum TypRadyPD
+        Ciselna_rada_prijmu = 1
+        Prijmovy = 1
+        PD = 1
+        Rozvoz = 2
+        KnihaJizd = 3
+        Dobirka_Predana_Poistovne = 4
+    End Enum
+
+    ''' <summary>
+    ''' Vytvori prijmovy pokladni doklad (DOKLADY_PrijmoveDoklady) k vydanemu dokladu IDDoklad na jeho
+    ''' odberatele, na Castka (0 = zbyva uhradit) v mene dokladu, s cislem z rady prijmovych dokladu.
+    ''' S Uhradit zapise i uhradu dokladu timto pokladnim dokladem. Vraci ID pokladniho dokladu; -1,
+    ''' kdyz neni co uhradit.
+    ''' </summary>
+    Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Rada As TypRadyPD, ByVal Uhradit As Boolean, Optional ByVal Castka As Double = 0, Optional ByVal IDPokladna As Integer = -1) As Integer
+        Dim c = Doklady.UniversalController.Castka(IDDoklad)
+        If Castka = 0 Then Castka = c.Castka_ZbyvaUhradit_Cizi
+        If Castka = 0 Then Return -1
+        Dim IDMena As Integer = If(c.IDMenaCizi > 0, c.IDMenaCizi, c.IDMena)
+        Dim Cmd As New SqlCommand("INSERT INTO DOKLADY_PrijmoveDoklady (ID_Kontakt, Cislo, Castka, Castka_Cela, Castka_Hal, Castka_Zakladni, Kurz, ID_Druh, ID_Mena, ID_MenaZakladni, ID_Doklad, ID_Uzivatel, ID_TypOdberatele, ID_Zamestnanec, Datum, Je_Storno, Ucel, Poznamka) " &
+                                  "SELECT ID_Kontakt, @Cislo, @Castka, @Castka, 0, @Castka * @Kurz, @Kurz, @Rada, @Mena, ID_Mena, ID, @Uzivatel, 0, -1, getdate(), 0, Cislo_Dokladu, '' FROM DOKLADY WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
+        Dim ID As Integer
+        Try
+            Cmd.Parameters.AddWithValue("@Cislo", DocumentSeries.Series.GetFinalSeries(Session, DocumentSeries.Enums.DocumentType.IncomeSaleDoc).Number)
+            Cmd.Parameters.AddWithValue("@Castka", Castka)
+            Cmd.Parameters.AddWithValue("@Kurz", c.Kurz)
+            Cmd.Parameters.AddWithValue("@Rada", CInt(Rada))
+            Cmd.Parameters.AddWithValue("@Mena", IDMena)
+            Cmd.Parameters.AddWithValue("@Uzivatel", CurrentConnection.mdCurrent.User.ID)
+            Cmd.Parameters.AddWithValue("@ID", IDDoklad)
+            ID = CInt(Val(Cmd.ExecuteScalar & ""))
+        Finally
+            Database.Close(Cmd)
+        End Try
+        If ID < 1 Then Return -1
+        If Uhradit Then Core.Uhrady.Uhrada.Create(IDDoklad, ID, Payments.Enums.PaymentDocTypes.Receipt, Payments.Enums.PaymentMethods.Cash, IDMena, Castka, Now, "", True, c.Kurz, True)
+        Return ID
+    End Function
+
+End Class
+End Namespace

@@ -1,0 +1,24 @@
+Imports System.Data.SqlClient
+
+Namespace NETCore.Warehouse
+Partial Public Class Polozka
+
+    ''' <summary>
+    ''' Nova cena polozky ID se slevou Procento: z bezne ceny polozky (Cena_MJ), s ZBezneCeny, jinak
+    ''' z ceny, ktera uz na dokladu je (Cena_MJ_PoSleve). Castka celkem se prepocte s mnozstvim.
+    ''' </summary>
+    Public Shared Sub UpdateCastka_Vydej(ByVal ID As Integer, ByVal Procento As Double, ByVal ZBezneCeny As Boolean)
+        Dim Zaklad As String = If(ZBezneCeny, "isnull(Cena_MJ,0)", "isnull(Cena_MJ_PoSleve,0)")
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET SlevaProcenta=@P, Cena_MJ_PoSleve=" & Zaklad & " * (100 - @P) / 100, " &
+                                 "Cena_Celkem_PoSleve=isnull(Mnozstvi_Vydej,0) * " & Zaklad & " * (100 - @P) / 100 WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@P", Procento)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+End Class
+End Namespace
