@@ -919,6 +919,8 @@ Public Class IFormMainBar
         Mesic = LastMonth
         ' Prepocet cen dokladu (052): vybrany mesic, tedy mesic predchazejici.
         C_SelectedMonth = LastMonth
+        ' Vsechny doklady od pocatku (editor faktury 052): editory data se nenastavuji.
+        Historical = 0
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

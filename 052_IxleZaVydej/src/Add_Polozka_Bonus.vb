@@ -436,7 +436,7 @@ Public Class Add_Polozka_Bonus
     ''' larger value is cancelled and replaced by the available amount.
     ''' </summary>
     Private Sub CtlCeny1_ValidateMnozstvi(ByRef Cancel As Boolean, ByRef Value As Double) Handles CtlCeny1.ValidateMnozstvi
-        Dim p As Warehouse.SkladoveKarty.ZustatekSkladoveKarty = Warehouse.SkladoveKarty.Karta.MJZustatek(CtlProductGroup1.IDPodprodukt, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad)
+        Dim p As [Shared].NETCore.Sklad.SkladoveKarty.ZustatekSkladoveKarty = Warehouse.SkladoveKarty.Karta.MJZustatek(CtlProductGroup1.IDPodprodukt, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad)
 
         If CtlCeny1.Mnozstvi > p.MJDispozice Then
             Cancel = True

@@ -429,7 +429,7 @@ Public Class Add_Polozka_Zbozi
         If AddNewMode = True Then
             ' Na novych nesmim zadat mnozstvi vetsi nez je dostupne
             If Not Me.chkMinusem.Checked Then
-                Dim SkladoveKartyZustatek As Core.NETCore.Warehouse.SkladoveKarty.ZustatekSkladoveKarty = Core.NETCore.Warehouse.SkladoveKarty.Karta.MJZustatek(CtlProductGroup1.IDPodprodukt, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad)
+                Dim SkladoveKartyZustatek As Core.Shared.NETCore.Sklad.SkladoveKarty.ZustatekSkladoveKarty = Core.NETCore.Warehouse.SkladoveKarty.Karta.MJZustatek(CtlProductGroup1.IDPodprodukt, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad)
                 If CtlCeny1.Mnozstvi > SkladoveKartyZustatek.MJDispozice Then
                     Cancel = True
                     Value = SkladoveKartyZustatek.MJDispozice

@@ -104,7 +104,7 @@ Partial Public Class Doklad_Faktura
             Set_Tlacitka()
 
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
         Finally
             ' The reader and command are closed even when loading fails. The cursor reset below
             ' still runs because the exception is handled here.
@@ -175,7 +175,7 @@ Partial Public Class Doklad_Faktura
         Catch ex As Exception
             ' Errors are reported here and not rethrown, so callers that save and then close or
             ' print carry on either way.
-            UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
         Finally
             Database.Close(cmd)
         End Try
@@ -426,7 +426,7 @@ Partial Public Class Doklad_Faktura
             Rozpis_DPH1.RefreshDPHList()
 
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
         End Try
 
 

@@ -133,7 +133,7 @@ Partial Public Class ctlPolozkyDokladu
                     .Columns("Mena").Header.Caption = "Měna"
                     .Columns("MinMax").Header.Caption = "Min / Max" & Chr(13) & Chr(10) & " sklad. skup."
 
-                    .Columns("Points").Header.Caption = "Bodová" & Chr$(13) & Chr$(10) & "hodnota"
+                    .Columns("Points").Header.Caption = "Bodová" & Chr(13) & Chr(10) & "hodnota"
 
 
                     ' Visible positions run from 0 to 20 without gaps. Hidden columns keep their

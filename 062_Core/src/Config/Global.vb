@@ -85,6 +85,32 @@ Public Class [Global]
                 End Try
             End Get
         End Property
+
+        ''' <summary>Marze polozky dokladu v %, pod kterou seznam polozek varuje (SET_ID 100045011; chybejici radek = 0, bez varovani).</summary>
+        Public ReadOnly Property MarginVerifyPercent As Double
+            Get
+                Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+                Try
+                    Cmd.Parameters.AddWithValue("@ID", 100045011)
+                    Return Val(Cmd.ExecuteScalar & "")
+                Finally
+                    NETCore.Database.Close(Cmd)
+                End Try
+            End Get
+        End Property
+
+        ''' <summary>Pokladni doklad k uhrade faktury se tiskne (SET_ID 100045012; chybejici radek = ne).</summary>
+        Public ReadOnly Property PrintCashVoucher As Boolean
+            Get
+                Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+                Try
+                    Cmd.Parameters.AddWithValue("@ID", 100045012)
+                    Return Val(Cmd.ExecuteScalar & "") <> 0
+                Finally
+                    NETCore.Database.Close(Cmd)
+                End Try
+            End Get
+        End Property
     End Class
 End Class
 End Namespace

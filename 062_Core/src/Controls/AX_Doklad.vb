@@ -23,6 +23,7 @@ Public Class AX_Doklad
         Rekodilac = Standard
         ' Jmeno, ktere uklada navrhar 052 (AddZaloha).
         FullWithoutPoznamka = Standard
+        Vydane_FV = Standard
     End Enum
 
     Friend WithEvents LblDoklad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

@@ -24,5 +24,8 @@ Public Enum SystemState
     ''' <summary>Edice programu, na kterou se ptaji casti (ucetnictvi); zde bezi plna verze NET.</summary>
     NET = 12
     Lite = 13
+    ''' <summary>Program bezi a uzivatel pracuje s daty (052 ctlCeny, ctlPolozkyDokladu), jako AP_WORKING.</summary>
+    Running = AP_WORKING
+    Selection = AP_WORKING
 End Enum
 End Namespace

@@ -27,5 +27,12 @@ Public Class SettingForBonusovyProgram
         End Get
     End Property
 
+    ''' <summary>Hodnota jednoho bodu pri jeho cerpani (sleva za body), nastaveni 200014003.</summary>
+    Public Shared ReadOnly Property HodnotaBoduPriPouziti() As Double
+        Get
+            Return Value(200014003)
+        End Get
+    End Property
+
 End Class
 End Namespace

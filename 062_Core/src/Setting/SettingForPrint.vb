@@ -77,5 +77,26 @@ Public Class SettingForPrint
             Return GlobalniHodnota(100018200 + Skupina)
         End Get
     End Property
+    ''' <summary>Pred tiskem stitku polozek dokladu se nabidne vyber tiskopisu (SET_ID 100018010; chybejici radek = ne).</summary>
+    Public Shared ReadOnly Property ShowReportSelectDialogForStockLabelPrint As Boolean
+        Get
+            Return Val(GlobalniHodnota(100018010)) <> 0
+        End Get
+    End Property
+
+    ''' <summary>K e-mailu s dokladem se nepridavaji adresy pobocek odberatele (SET_ID 100018011; chybejici radek = ne).</summary>
+    Public Shared ReadOnly Property NotAddEmailsOfBranchesForSendingDocuments As Boolean
+        Get
+            Return Val(GlobalniHodnota(100018011)) <> 0
+        End Get
+    End Property
+
+    ''' <summary>Faktura se netiskne pro ucetni (SET_ID 100018012; chybejici radek = ne).</summary>
+    Public Shared ReadOnly Property DisableAccountPrint_Faktura As Boolean
+        Get
+            Return Val(GlobalniHodnota(100018012)) <> 0
+        End Get
+    End Property
+
 End Class
 End Namespace

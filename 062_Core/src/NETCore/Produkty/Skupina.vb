@@ -208,5 +208,19 @@ Public Class Skupina
             NETCore.Database.Close(Cmd)
         End Try
     End Sub
+
+    ''' <summary>Bodova hodnota nakupu skupiny v bonusovem programu (SKLAD_Produkty.BonusovySystem_BodovaHodnotaNakup); bez ni 0.</summary>
+    Public Shared ReadOnly Property BonusovySystem_BodovaHodnotaNakup(ByVal IDSkupina As Integer) As Double
+        Get
+            Return Val(Hodnota("BonusovySystem_BodovaHodnotaNakup", IDSkupina) & "")
+        End Get
+    End Property
+
+    ''' <summary>Skupina ma bodovou hodnotu nakupu.</summary>
+    Public Shared ReadOnly Property HasBodovaHodnotaNakup(ByVal IDSkupina As Integer) As Boolean
+        Get
+            Return BonusovySystem_BodovaHodnotaNakup(IDSkupina) > 0
+        End Get
+    End Property
 End Class
 End Namespace

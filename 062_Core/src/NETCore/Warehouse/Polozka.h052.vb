@@ -20,5 +20,46 @@ Partial Public Class Polozka
         End Try
     End Sub
 
+    ''' <summary>Skladova karta polozky (DOKLADY_Polozky.ID_SkladKarta).</summary>
+    Public Shared Property IDSkladKarta(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_SkladKarta") & ""))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_SkladKarta", value)
+        End Set
+    End Property
+
+    ''' <summary>Produkt polozky (DOKLADY_Polozky.ID_Produkt).</summary>
+    Public Shared Property IDProdukt(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_Produkt") & ""))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_Produkt", value)
+        End Set
+    End Property
+
+    Private Shared Function Sloupec(ByVal ID As Integer, ByVal Nazev As String) As Object
+        Dim cm As New SqlCommand("SELECT " & Nazev & " FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Private Shared Sub ZapsatSloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Hodnota As Object)
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET " & Nazev & "=@H WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@H", Hodnota)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
 End Class
 End Namespace

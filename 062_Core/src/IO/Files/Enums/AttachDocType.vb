@@ -52,5 +52,7 @@ Public Enum AttachDocType
     Reklamace = 27
     ZpetnyList = 28
     adt_Vraceny_polozka = 29
+    ''' <summary>Prilohy a poznamky vydaneho dokladu (faktura, jeho editor 052), jako ostatni doklady.</summary>
+    P_Prijmout = Dokument
 End Enum
 End Namespace

@@ -4,9 +4,14 @@ Namespace NETCore.Doklady.Vydane
 Partial Public Class Doklad
 
     ''' <summary>Doklad byl vytisten (DOKLADY.Printed = 1).</summary>
-    Public Shared Function Tisknuto(ByVal ID As Integer) As Boolean
-        Return Val(Sloupec(ID, "Printed", 0)) = 1
-    End Function
+    Public Shared Property Tisknuto(ByVal ID As Integer) As Boolean
+        Get
+            Return Val(Sloupec(ID, "Printed", 0)) = 1
+        End Get
+        Set(ByVal value As Boolean)
+            ZapsatSloupec(ID, "Printed", If(value, 1, 0))
+        End Set
+    End Property
 
     ''' <summary>Doklad byl vytisten na fiskalni pokladne (DOKLADY.PrintedOnFiskal = 1).</summary>
     Public Shared Function TisknutoFM(ByVal ID As Integer) As Boolean
@@ -110,6 +115,57 @@ Partial Public Class Doklad
             ZapsatSloupec(ID, "BonusPointsEnabled", If(value, 1, 0))
         End Set
     End Property
+
+    ''' <summary>Bonusova faktura ID cerpa body svymi bonusovymi polozkami: cerpani se zapise znovu podle bodu polozek.</summary>
+    Public Shared Sub BonusInvoicePointsRecount(ByVal ID As Integer)
+        If Not IsInvoiceBonus(ID) Then Exit Sub
+        Dim t As New DataTable
+        Dim a As New SqlDataAdapter("SELECT ID, isnull(BonusPoints,0) AS Body FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND ID_Typ=@Typ", Database.Connection)
+        a.SelectCommand.Parameters.AddWithValue("@ID", ID)
+        a.SelectCommand.Parameters.AddWithValue("@Typ", CInt(Enums.TypPolozky.Bonus))
+        Try
+            a.Fill(t)
+        Finally
+            Database.Close(a)
+        End Try
+        For Each r As DataRow In t.Rows
+            BonusSystem.BonusPoints.AddUsedPoints(ID, CInt(r("ID")), CDbl(r("Body")), "Prodej za body")
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Zapise do dokladu ID stav odberatele v dobe tisku: body k dispozici (DOKLADY.BonusPoints_Stav)
+    ''' a neuhrazene pohledavky jeho jinych vydanych dokladu (DOKLADY.Pohledavky_Stav).
+    ''' </summary>
+    Public Shared Sub UlozitDoDokladuAktualniStavPohledavekaBonusovychBodu(ByVal ID As Integer)
+        Dim IDPartner As Integer = IDOdberatel(ID)
+        ZapsatSloupec(ID, "BonusPoints_Stav", BonusSystem.BonusPoints.AvailablePoints(IDPartner))
+        Dim cm As New SqlCommand("SELECT isnull(sum(isnull(D.Castka,0) - (SELECT isnull(sum(U.Castka),0) FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=D.ID)),0) FROM DOKLADY D " &
+                                 "WHERE D.ID_Kontakt=@Partner AND D.ID<>@ID AND D.ID_TypDokladu=@Typ AND isnull(D.Je_Storno,0)=0", Database.Connection)
+        Dim Pohledavky As Double
+        Try
+            cm.Parameters.AddWithValue("@Partner", IDPartner)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@Typ", CInt(Enums.Typy.Vydane))
+            Pohledavky = Val(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+        ZapsatSloupec(ID, "Pohledavky_Stav", Pohledavky)
+    End Sub
+
+    ''' <summary>
+    ''' Pridani sluzby do dokladu ID (vydany doklad nebo vydejka podle Typ) v okne frmAddService; vydany
+    ''' doklad se prepocte. True, kdyz byla sluzba pridana.
+    ''' </summary>
+    Public Shared Function AddServiceItemDialog(ByVal ID As Integer, ByVal Typ As frmAddService.DocumentType) As Boolean
+        Using f As New frmAddService
+            If f.ShowDialog() <> DialogResult.OK Then Return False
+            If f.Ulozit(ID, Typ) < 1 Then Return False
+        End Using
+        If Typ <> frmAddService.DocumentType.Vydejka Then PrepocetDokladu(ID)
+        Return True
+    End Function
 
 End Class
 End Namespace

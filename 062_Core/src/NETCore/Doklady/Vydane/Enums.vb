@@ -82,6 +82,27 @@ Namespace NETCore.Doklady.Vydane.Enums
     ''' <summary>Typy položek dokladů (DOKLADY_Polozky.ID_Typ, DOKLADY_Polozky_Typy).</summary>
     Public Enum TypPolozky
         Zbozi = 1
+        ''' <summary>Typy polozek, jak je ciselne bere Core.Shared Doklady.Enums.TypPolozky; textova polozka je typ 7.</summary>
+        PolozkaZbozi = Zbozi
+        Dobropis_zbozi = Zbozi
+        Sluzba = 2
+        Text = 7
+        Typ7 = 7
+        Sleva = 15
+        Zaloha = 21
+        Korekce = 999
+        ''' <summary>Bonusova polozka (body bonusoveho programu); ctlPolozkyDokladu ji otevira cislem 600.</summary>
+        Bonus = 600
+        ''' <summary>Cenove rady polozky, podle nichz ctlCeny omezuje upravu ceny; do DOKLADY_Polozky se neukladaji.</summary>
+        Velkoobchod = 1001
+        Maloobchod = 1002
+        Pokladni = 1003
+    End Enum
+
+    ''' <summary>Smer pohybu polozky dokladu (DOKLADY_Polozky.ID_DruhPohybu): prijem 1 (zaloha), vydej 2.</summary>
+    Public Enum TypPohybu
+        Prijem = 1
+        Vydej = 2
     End Enum
 
 End Namespace

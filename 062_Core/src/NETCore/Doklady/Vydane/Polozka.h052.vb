@@ -24,5 +24,119 @@ Partial Public Class Polozka
         Return True
     End Function
 
+    ''' <summary>Body bonusoveho programu, za ktere se polozka prodava (DOKLADY_Polozky.BonusPoints).</summary>
+    Public Shared Property BonusPoints(ByVal ID As Integer) As Double
+        Get
+            Return Castka("BonusPoints", ID)
+        End Get
+        Set(ByVal value As Double)
+            Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET BonusPoints=@B WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@B", value)
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
+
+    ''' <summary>Vydane mnozstvi polozky (Mnozstvi_Vydej).</summary>
+    Public Shared Function Mnozstvi(ByVal ID As Integer) As Double
+        Return Castka("Mnozstvi_Vydej", ID)
+    End Function
+
+    Private Shared Sub Prikaz(ByVal SQL As String, ByVal ParamArray Hodnoty() As Object)
+        Dim cm As New SqlCommand(SQL, Database.Connection)
+        Try
+            For i As Integer = 0 To Hodnoty.Length - 1
+                cm.Parameters.AddWithValue("@P" & i, Hodnoty(i))
+            Next
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Smaze polozku ID (s Ask az po potvrzeni) i polozky na ni vazane a prepocte jeji doklad.
+    ''' Vraci True, kdyz byla smazana.
+    ''' </summary>
+    Public Shared Function DeleteByID(ByVal ID As Integer, ByVal Ask As Boolean) As Boolean
+        If Ask AndAlso Ixleza.Controls.UI.MsgboxTranslated("Opravdu smazat položku dokladu?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Return False
+        Dim IDDokladu As Integer = IDDoklad(ID)
+        Prikaz("DELETE FROM DOKLADY_Polozky WHERE ID=@P0 OR ID_Polozka_Vazana=@P0", ID)
+        If IDDokladu > 0 Then Doklad.PrepocetDokladu(IDDokladu)
+        Return True
+    End Function
+
+    ''' <summary>Smaze vsechny polozky IDs (i vazane) po jednom potvrzeni.</summary>
+    Public Shared Sub DeleteByIDsWithOrderDialog(ByVal IDs As IEnumerable(Of Integer))
+        If IDs Is Nothing OrElse Not IDs.Any Then Exit Sub
+        If Ixleza.Controls.UI.MsgboxTranslated("Opravdu smazat označené položky dokladu?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
+        For Each ID As Integer In IDs.ToList
+            DeleteByID(ID, False)
+        Next
+    End Sub
+
+    ''' <summary>Odpoji polozku ID z dokladu (zustane jen na sve vydejce, ID_Doklad = -1) a prepocte doklad.</summary>
+    Public Shared Function DetachByID(ByVal ID As Integer) As Boolean
+        Dim IDDokladu As Integer = IDDoklad(ID)
+        Prikaz("UPDATE DOKLADY_Polozky SET ID_Doklad=-1 WHERE ID=@P0 AND isnull(ID_Prijemka,0)>0", ID)
+        If IDDokladu > 0 Then Doklad.PrepocetDokladu(IDDokladu)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Zbozi vazane na produkt polozky IDPolozka (SKLAD_Produkty_VazaneProdukty, ID_Typ 1) pridá na
+    ''' doklad IDDoklad jako polozky vazane na ni (ID_Polozka_Vazana), v mnozstvi vazby krat mnozstvi
+    ''' polozky a za cenu vazby; drive pridane vazane polozky nahradi. Vraci pocet pridanych.
+    ''' </summary>
+    Public Shared Function AddChainedItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal IDPolozka As Integer) As Integer
+        Prikaz("DELETE FROM DOKLADY_Polozky WHERE ID_Polozka_Vazana=@P0", IDPolozka)
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_DruhPohybu, ID_Produkt, ID_MJ, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, ID_Polozka_Vazana) " &
+                                 "SELECT @Doklad, 1, 2, V.ID_Produkt_Vazany, P.ID_MJ, isnull(V.Mnozstvi,1) * isnull(P.Mnozstvi_Vydej,0), isnull(V.Cena,0), isnull(V.Cena,0), isnull(V.Cena,0) * isnull(V.Mnozstvi,1) * isnull(P.Mnozstvi_Vydej,0), 0, P.ID " &
+                                 "FROM DOKLADY_Polozky P JOIN SKLAD_Produkty_VazaneProdukty V ON V.ID_Produkt=P.ID_Produkt AND isnull(V.ID_Typ,0)=1 WHERE P.ID=@ID", Database.Connection)
+        Dim n As Integer
+        Try
+            cm.Parameters.AddWithValue("@Doklad", IDDoklad)
+            cm.Parameters.AddWithValue("@ID", IDPolozka)
+            n = cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+        If n > 0 Then Doklad.PrepocetDokladu(IDDoklad)
+        Return n
+    End Function
+
+    ''' <summary>Vazane zbozi ke vsem polozkam dokladu IDDoklad (AddChainedItem); True, kdyz nejake pribylo.</summary>
+    Public Shared Function AddChainedItems(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer) As Boolean
+        Dim t As New DataTable
+        Dim a As New SqlDataAdapter("SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Polozka_Vazana,0)<1", Database.Connection)
+        a.SelectCommand.Parameters.AddWithValue("@ID", IDDoklad)
+        Try
+            a.Fill(t)
+        Finally
+            Database.Close(a)
+        End Try
+        Dim n As Integer = 0
+        For Each r As DataRow In t.Rows
+            n += AddChainedItem(Session, IDDoklad, CInt(r("ID")))
+        Next
+        Return n > 0
+    End Function
+
+    ''' <summary>
+    ''' Prodejni cena polozky ID jako prirazka Prirazka % k nakupni cene: s ZCenikove k cenikove
+    ''' nakupni cene (Cena_Nakup_MJ), jinak ke skladove (Cena_MJ_Nakupni); sleva se nuluje.
+    ''' </summary>
+    Public Shared Sub UpdateCustomerPrice(ByVal ID As Integer, ByVal Prirazka As Double, ByVal ZCenikove As Boolean)
+        Dim Zaklad As String = If(ZCenikove, "isnull(Cena_Nakup_MJ,0)", "isnull(Cena_MJ_Nakupni,0)")
+        Prikaz("UPDATE DOKLADY_Polozky SET SlevaProcenta=0, Cena_MJ=" & Zaklad & " * (100 + @P1) / 100, Cena_MJ_PoSleve=" & Zaklad & " * (100 + @P1) / 100, " &
+               "Cena_Celkem_PoSleve=isnull(Mnozstvi_Vydej,0) * " & Zaklad & " * (100 + @P1) / 100 WHERE ID=@P0", ID, Prirazka)
+        Dim IDDokladu As Integer = IDDoklad(ID)
+        If IDDokladu > 0 Then Doklad.PrepocetDokladu(IDDokladu)
+    End Sub
+
 End Class
 End Namespace

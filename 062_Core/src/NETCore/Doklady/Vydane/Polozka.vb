@@ -26,9 +26,22 @@ Public Class Polozka
         Return Database.cSysnum(Hodnota(Sloupec, ID) & "")
     End Function
 
-    Public Shared Function IDDoklad(ByVal ID As Integer) As Integer
-        Return Cislo("ID_Doklad", ID)
-    End Function
+    ''' <summary>Doklad polozky (ID_Doklad); zapis polozku presune na jiny doklad.</summary>
+    Public Shared Property IDDoklad(ByVal ID As Integer) As Integer
+        Get
+            Return Cislo("ID_Doklad", ID)
+        End Get
+        Set(ByVal value As Integer)
+            Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Doklad=@D WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@D", value)
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
 
     ''' <summary>Skladovy doklad (vydejka) polozky (ID_Prijemka).</summary>
     Public Shared Function IDDokladSkladovy(ByVal ID As Integer) As Integer

@@ -10,6 +10,8 @@ Public Class Polozka_Sluzba
     Public Enum TypCeny
         MC = 0
         velkoobchodní = 1
+        ''' <summary>Cena podle mnozstvi (navrhar 052 Add_Polozka_Sluzba).</summary>
+        CenaMnozstevni = 2
     End Enum
 
     Public Event OnKartaChange(ByVal cSluzbaID As Integer)
@@ -83,6 +85,19 @@ Public Class Polozka_Sluzba
             iIDSluzba = ID
             RaiseEvent OnKartaChange(ID)
         End If
+    End Sub
+
+    ''' <summary>Pole, v nemz se sluzba vybira (seznam kod - nazev).</summary>
+    Public ReadOnly Property TxtKodZbozi As Control
+        Get
+            Return cboSluzba
+        End Get
+    End Property
+
+    ''' <summary>Vyzve k upresneni sluzby: nacte seznam a preda mu fokus.</summary>
+    Public Sub Upresnit()
+        If cboSluzba.DataSource Is Nothing Then Nacist()
+        cboSluzba.Focus()
     End Sub
 End Class
 End Namespace

@@ -118,5 +118,27 @@ Public Class Karta
         End Try
     End Function
 
+
+    ''' <summary>Zustatek karty produktu IDProdukt na skladu IDSklad (MJ_FIFO, rezervace MJ_Rezervace); bez karty 0.</summary>
+    Public Shared ReadOnly Property MJZustatek(ByVal IDProdukt As Integer, ByVal IDSklad As Integer) As Core.[Shared].NETCore.Sklad.SkladoveKarty.ZustatekSkladoveKarty
+        Get
+            Dim r As New Core.[Shared].NETCore.Sklad.SkladoveKarty.ZustatekSkladoveKarty
+            Dim cm As New SqlCommand("SELECT isnull(sum(MJ_FIFO),0), isnull(sum(MJ_Rezervace),0) FROM SKLAD_Karty WHERE ID_Produkt=@Produkt AND ID_Sklad=@Sklad", Database.Connection)
+            Dim rd As SqlDataReader = Nothing
+            Try
+                cm.Parameters.AddWithValue("@Produkt", IDProdukt)
+                cm.Parameters.AddWithValue("@Sklad", IDSklad)
+                rd = cm.ExecuteReader
+                If rd.Read Then
+                    r.MJSkladem = Database.cSysnum(rd(0) & "")
+                    r.MJRezervace = Database.cSysnum(rd(1) & "")
+                    r.MJDispozice = r.MJSkladem - r.MJRezervace
+                End If
+            Finally
+                Database.Close(rd, cm)
+            End Try
+            Return r
+        End Get
+    End Property
 End Class
 End Namespace

@@ -1,0 +1,93 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+
+''' <summary>
+''' 052 Vydej, issued invoices, on the SQL Server stand-in: an invoice of two items for a partner,
+''' cancelled in the storno dialog (Doklad_Storno: sp_DOKLADY_Storno step by step, the items kept in
+''' the removed-items list), and the dialog's refusals of a paid invoice and of an empty reason.
+''' </summary>
+<Collection("Start")>
+Public Class FakturyTests
+    Implements IDisposable
+
+    Private ReadOnly Partner As Integer
+    Private ReadOnly Shown As New List(Of String)
+    Private ReadOnly Watch As New Timer With {.Interval = 100}
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Mena) VALUES (N'Odběratel Faktura 052', 0, 1); SELECT SCOPE_IDENTITY()"))
+        ' A message box is noted and closed, so no test waits on it.
+        AddHandler Watch.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).ToList
+                                       Shown.Add(f.Text)
+                                       f.Close()
+                                   Next
+                               End Sub
+        Watch.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Watch.Dispose()
+        Dim Doklady As String = "(SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")"
+        Value("DELETE FROM DOKLADY_Polozky_Storno WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt=" & Partner)
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID=" & Partner)
+    End Sub
+
+    ''' <summary>An invoice of the partner with two goods items (2 x 100 and 1 x 50), its total recalculated.</summary>
+    Private Function Faktura() As Integer
+        Dim ID = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.IDPartner = Partner, .IDPrijemce = Partner})
+        Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        For Each p In {(2.0, 100.0), (1.0, 50.0)}
+            Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(Session, ID, -1, -1, -1, p.Item1, "", 0, p.Item2, p.Item2, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+        Next
+        Core.NETCore.Doklady.Vydane.Doklad.PrepocetDokladu(ID)
+        Return ID
+    End Function
+
+    ''' <summary>Opens the storno dialog of invoice ID for a new cancellation, types Duvod and presses OK.</summary>
+    Private Function Stornovat(ID As Integer, Duvod As String) As Form
+        Dim Frm As New IxleZa.Vydej.Doklad_Storno(ID, True)
+        Frm.Show()
+        Find(Of Control)(Frm, "cb_duvodstorna").Text = Duvod
+        Find(Of Button)(Frm, "BtnOK").PerformClick()
+        Application.DoEvents()
+        Return Frm
+    End Function
+
+    <Fact>
+    Public Sub Storno_CancelsTheInvoiceAndEmptiesItsItems()
+        Dim ID = Faktura()
+        Assert.Equal(250.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
+        Stornovat(ID, "Chybně vystaveno").Dispose()
+        Assert.Equal(1, CInt(Value("SELECT Je_Storno FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal("Chybně vystaveno", CStr(Value("SELECT Je_Storno_Duvod FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal(1, CInt(Value("SELECT Je_Storno_Uzivatel FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal(0.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND Mnozstvi_Vydej<>0", ID)))
+        ' The items as they were stay in the removed-items list.
+        Assert.Equal(250.0, CDbl(Value("SELECT sum(Cena_Celkem_PoSleve) FROM DOKLADY_Polozky_Storno WHERE ID_Doklad=@ID", ID)))
+    End Sub
+
+    <Fact>
+    Public Sub Storno_RefusesAPaidInvoiceAndAnEmptyReason()
+        Dim Zaplacena = Faktura()
+        Value("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka) VALUES (@ID, getdate(), 250)", Zaplacena)
+        Dim Nezaplacena = Faktura()
+        For Each c In {(Zaplacena, "Chybně vystaveno"), (Nezaplacena, "  ")}
+            Dim Frm = Stornovat(c.Item1, c.Item2)
+            Assert.True(Frm.Visible)
+            Frm.Dispose()
+            Assert.Equal(0, CInt(Value("SELECT isnull(Je_Storno,0) FROM DOKLADY WHERE ID=@ID", c.Item1)))
+            Assert.Equal(250.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", c.Item1)))
+        Next
+        Assert.Equal(2, Shown.Count)
+    End Sub
+End Class
