@@ -108,3 +108,24 @@ CREATE TABLE SYSTEM_TriggerExceptions (
     Datum datetime NULL
 )
 GO
+
+-- The transport's print and delivery settings the invoice print reads (Core Dopravy.Doprava,
+-- Doprava.Setting), the Zasilkovna flag of a transport service and its pick-up branches.
+ALTER TABLE DOPRAVA_CIS_SeznamDoprav ADD
+    Tisknout_Stitek int NULL,
+    Tiskopis_ID_Stitek int NULL,
+    NeprovadetTiskNL int NULL,
+    Rozvoz int NULL,
+    Rozvoz_IDRidic int NULL,
+    GenerovatNakladovyList int NULL
+GO
+
+ALTER TABLE DOPRAVA_CIS_SkupinyDoprav ADD
+    Zasilkovna int NULL
+GO
+
+CREATE TABLE DOPRAVA_Zasilkovna_Pobocky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(200) NULL
+)
+GO

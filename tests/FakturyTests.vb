@@ -62,6 +62,41 @@ Public Class FakturyTests
         Return Frm
     End Function
 
+    ''' <summary>
+    ''' Tisk_Faktura of a cash invoice, as the editor opens it: the invoice goes to the print server's
+    ''' queue in the chosen form of print group 3 and is marked printed; paid in the cash register, it
+    ''' gets an income voucher that pays it in full.
+    ''' </summary>
+    <Fact>
+    Public Sub Tisk_PrintsTheInvoiceAndPaysItInTheCashRegister()
+        Dim ID = Faktura()
+        Value("UPDATE DOKLADY SET ID_FormaUhrady=1 WHERE ID=@ID", ID)
+        Dim Pokladna = Value("SELECT Is_Pokladna FROM UZIVATELE WHERE ID=1")
+        Dim IDReport = CInt(Value("INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies) VALUES (3, N'Faktura test 052', 0, 1); SELECT SCOPE_IDENTITY()"))
+        ' The income voucher's form (print group 20), which the payment in the cash register needs.
+        Dim IDPokladni = CInt(Value("INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies) VALUES (20, N'Příjmový doklad test 052', 0, 1); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("UPDATE UZIVATELE SET Is_Pokladna=1 WHERE ID=1")
+            Using Frm As New IxleZa.Vydej.Tisk_Faktura(ID)
+                Frm.Show()
+                Application.DoEvents()
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Frm, "CboDokument").Value = IDReport
+                Find(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(Frm, "chkNetisDokladProUcetnictvi").Checked = True
+                Find(Of RadioButton)(Frm, "optUhradaPokladna").Checked = True
+                Find(Of Button)(Frm, "BtnTisk").PerformClick()
+                Application.DoEvents()
+            End Using
+            Assert.Equal(CStr(ID), CStr(Value("SELECT ReportQry FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID", IDReport)))
+            Assert.Equal(1, CInt(Value("SELECT Printed FROM DOKLADY WHERE ID=@ID", ID)))
+            Assert.Equal(250.0, CDbl(Value("SELECT Castka FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad=@ID", ID)))
+            Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(ID).Uhrada)
+        Finally
+            Value("UPDATE UZIVATELE SET Is_Pokladna=" & If(IsDBNull(Pokladna), "NULL", CStr(Pokladna)) & " WHERE ID=1")
+            Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", IDReport)
+            Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", IDPokladni)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Storno_CancelsTheInvoiceAndEmptiesItsItems()
         Dim ID = Faktura()

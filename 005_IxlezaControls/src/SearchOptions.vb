@@ -69,4 +69,6 @@ Public Enum SearchOptions
     CodeAndDes = StartWith
     ' Full-like search of 039's asset list: the stored value contains the entered value.
     Fulllike = Contains
+    ' Tisk faktury (052): hledani jen v tomto vypisu, jako StartWith.
+    OnlyThisStatement = StartWith
 End Enum

@@ -312,7 +312,7 @@ Public Class Add_Polozka_Bonus
             rdr = cmd.ExecuteReader
 
             If rdr.Read Then
-                Dim Total As DateTime = Doklady.Vydane.Doklad.Datum(iIDDoklad)
+                Dim Total As Date = Doklady.Vydane.Doklad.Datum(iIDDoklad)
 
                 Total = Total.AddYears(Val(rdr("Zaruka_Roky") & ""))
                 Total = Total.AddMonths(Val(rdr("Zaruka_Mesice") & ""))

@@ -141,7 +141,7 @@ Partial Public Class Doklad_Faktura
 
 
     Private Sub btnIntrastat_Click(sender As Object, e As EventArgs) Handles btnIntrastat.Click
-        UIShowInvoiceOptions(ID)
+        NETCore.Intrastat.UI.UIShowInvoiceOptions(ID)
     End Sub
 
     Private Sub btnZmeny_Click(sender As Object, e As EventArgs) Handles btnZmeny.Click

@@ -42,7 +42,7 @@ Partial Public Class Tisk_Faktura
         End If
 
         'Tisk adresniho stitku
-        Dim sPrintSetting As Structures.PrintDocumentSetting
+        Dim sPrintSetting As Core.Shared.Setting.Structures.PrintDocumentSetting
         If ChkStitek.Checked Then
 
             ' The label ignores the dialog's printer and copy fields. It uses the stored settings
@@ -305,7 +305,7 @@ Partial Public Class Tisk_Faktura
         Try
             ' Errors are swallowed, for example when nothing is selected. The copy count and
             ' printer then keep their previous values.
-            Dim oSetting As Core.Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
+            Dim oSetting As Core.Shared.Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
             nm_Kopie.Value = oSetting.Copies
             Set_Printer(oSetting.Printer)
         Catch
@@ -479,7 +479,7 @@ Partial Public Class Tisk_Faktura
     Private Sub cboDokumentProUcetnictvi_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboDokumentProUcetnictvi.ValueChanged
 
         Try
-            Dim oSetting As Core.Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(cboDokumentProUcetnictvi.SelectedItem.DataValue)
+            Dim oSetting As Core.Shared.Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(cboDokumentProUcetnictvi.SelectedItem.DataValue)
             nm_KopieProUcetnictvi.Value = oSetting.Copies
             Set_PrinterProUcetnictvi(oSetting.Printer)
         Catch

@@ -57,7 +57,7 @@ Partial Public Class Tisk_Faktura
 
             ' Only the drivers of this document's transport are offered.
             Dim Ridici = Core.NETCore.Dopravy.Doprava.RozvozIDRidic(Vydane.Doklad.IDDoprava(Me.iIDDoklad))
-            UI.FillListOfUsers(Me.cboRidic, Ridici, UserTypes.RidicKurýr, False, False, True)
+            NETCore.Users.UI.FillListOfUsers(Me.cboRidic, Ridici, UserTypes.RidicKurýr, False, False, True)
 
             'pokud se nejedná o prodej v pokladně
             If Me.Castka.Uhrada <> StavDokladu.UhrazenoVPokladne Then

@@ -71,7 +71,7 @@ Partial Public Class ctlPolozkyDokladu
                         End If
 
                         ' The chosen report's setting is read once and shared by every row.
-                        Dim _Setting As Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(IDReport)
+                        Dim _Setting As Core.Shared.Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(IDReport)
 
                         Dim PrintAmmount As String
 
@@ -238,7 +238,7 @@ Partial Public Class ctlPolozkyDokladu
 
                                 PrinterName = SettingForPrint.DocumentSetting(IDReport).Printer
 
-                                Dim _Setting As Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(IDReport)
+                                Dim _Setting As Core.Shared.Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(IDReport)
 
                                 Dim PrintAmmount As String = ""
 

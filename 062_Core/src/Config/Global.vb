@@ -112,5 +112,17 @@ Public Class [Global]
             End Get
         End Property
     End Class
+
+    Public Class Enums
+        ''' <summary>Model dokladu podle zeme firmy (vypocet DPH na dokladech): cesky, slovensky, polsky, srbsky.</summary>
+        Public Enum CountryModel
+            Cz = 0
+            CR = 0
+            Sk = 1
+            CMSlovakia = 1
+            Pl = 2
+            RS = 3
+        End Enum
+    End Class
 End Class
 End Namespace

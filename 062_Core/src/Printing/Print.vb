@@ -25,7 +25,9 @@ Public Module Print
     ''' Tisk tiskopisu DocID s vyberem Qry na tiskarnu teto stanice: uloha jde do tiskove fronty
     ''' (Print) s danou tiskarnou a poctem kopii. Druh vyberu Type urcuje tiskopis sam.
     ''' </summary>
-    Public Function PrintOnLocal(ByVal DocID As Integer, ByVal Qry As String, ByVal Qry2 As String, ByVal Qry3 As String, ByVal Qry4 As String, ByVal Qry5 As String, ByVal Printer As String, ByVal Copies As Integer, ByVal Type As QryType, ByVal DocName As String) As Boolean
+    Public Function PrintOnLocal(ByVal DocID As Integer, ByVal Qry As String, Optional ByVal Qry2 As String = "", Optional ByVal Qry3 As String = "", Optional ByVal Qry4 As String = "", Optional ByVal Qry5 As String = "", Optional ByVal Printer As String = "", Optional ByVal Copies As Integer = 1, Optional ByVal Type As QryType = QryType.Report, Optional ByVal DocName As String = "", Optional ByVal OdStrany As Integer = 0, Optional ByVal DoStrany As Integer = 0) As Boolean
+        ' Rozsah stran jde do nazvu ulohy; tiskovy server tiskne celou sestavu.
+        If OdStrany > 0 Then DocName &= " (" & OdStrany & "-" & DoStrany & ")"
         Return Print(DocID, DocName, Qry, Qry2, Qry3, Qry4, Qry5, "", Printer, Copies)
     End Function
 
@@ -127,7 +129,7 @@ Public Module Print
     ''' Vyexportuje tiskopis DocID pro zaznam ID do souboru v docasne slozce a vrati jeho cestu
     ''' (vyber zaznamu jako PrintDialog: ID prvni tabulky sestavy).
     ''' </summary>
-    Public Function CreatePDF(ByVal DocID As Integer, ByVal ID As Integer, ByVal Qry2 As String, ByVal Qry3 As String, ByVal Qry4 As String, ByVal Qry5 As String, ByVal Type As QryType, ByVal DocName As String) As String
+    Public Function CreatePDF(ByVal DocID As Integer, ByVal ID As Integer, Optional ByVal Qry2 As String = "", Optional ByVal Qry3 As String = "", Optional ByVal Qry4 As String = "", Optional ByVal Qry5 As String = "", Optional ByVal Type As QryType = QryType.Report, Optional ByVal DocName As String = "") As String
         Dim Report = IO.GetReport(DocID)
         Dim Tabulka As String = Report.Database.Tables.Select(Function(t) t.Name).FirstOrDefault
         Report.RecordSelectionFormula = "{" & Tabulka & ".ID}=" & ID

@@ -18,7 +18,8 @@ Public Class frmChangeLog
 
     Protected Overrides Function Dotaz() As String
         Return "SELECT L.ID, L.Datum, U.Uzivatel, L.RecordType, L.ID_Record, L.ChangeType, L.Popis, L.OldValue, L.NewValue " &
-               "FROM SYSTEM_ChangeLog L LEFT JOIN std_Uzivatele U ON U.ID=L.ID_Uzivatel"
+               "FROM SYSTEM_ChangeLog L LEFT JOIN std_Uzivatele U ON U.ID=L.ID_Uzivatel" &
+               If(iIDRecord > 0, " WHERE L.RecordType=" & CInt(iRecordType) & " AND L.ID_Record=" & iIDRecord, "")
     End Function
 
     Protected Overrides ReadOnly Property Razeni As String
@@ -40,5 +41,15 @@ Public Class frmChangeLog
         End With
     End Sub
 
+
+    Private ReadOnly iRecordType As Enums.RecordTypes = Enums.RecordTypes.NotSet
+    Private ReadOnly iIDRecord As Integer = -1
+
+    ''' <summary>Jen zmeny zaznamu IDRecord druhu RecordType.</summary>
+    Public Sub New(ByVal RecordType As Enums.RecordTypes, ByVal IDRecord As Integer)
+        Me.New()
+        iRecordType = RecordType
+        iIDRecord = IDRecord
+    End Sub
 End Class
 End Namespace

@@ -27,6 +27,8 @@ Public Class UniversalController
         Castecne_uhrazeno = 2
         ''' <summary>K dokladu je vytvoren prikaz k uhrade.</summary>
         Ve_zpracovani = 3
+        ''' <summary>Uhrazeno pri prodeji v pokladne (paragon uhrazeny pokladnim dokladem).</summary>
+        UhrazenoVPokladne = 4
     End Enum
 
     ''' <summary>Zpracovani zavazku: ve zpracovani (je k nemu prikaz) nebo ne.</summary>

@@ -18,6 +18,9 @@ Public Class DataExporter
         Excel = 2
         PDF = 7
         PriceListXLS = 8
+        ''' <summary>Polozky dokladu jako XML (priloha e-mailu s PDF dokladu).</summary>
+        XML_PDF1 = 9
+        XML = 9
     End Enum
 
     ''' <summary>

@@ -48,6 +48,14 @@ Public Class FiscalRegister
         Dim AllowDeliveryPayment As Boolean
     End Structure
 
+    ''' <summary>Nastaveni fiskalniho modulu, jak ho jmenuje tisk faktury (052): FiskalInfo.</summary>
+    Public Structure FiskalSettings
+        Dim PouzivatFiskalniModul As Boolean
+        Public Shared Widening Operator CType(ByVal Info As FiskalInfo) As FiskalSettings
+            Return New FiskalSettings With {.PouzivatFiskalniModul = Info.PouzivatFiskalniModul}
+        End Operator
+    End Structure
+
     Public Structure ComputerInfo
         Dim ComputerName As String
     End Structure

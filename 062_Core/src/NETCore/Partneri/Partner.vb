@@ -735,14 +735,17 @@ Public Class Partner
         OrdersToSupplier = 5
         ''' <summary>Nakup: soupisy vracenych polozek dodavateli (027).</summary>
         Purchase = 6
+        ' Jmena skupin, jak je uvadi tisk faktury (052); sloupec je podle prvniho jmena hodnoty.
+        Invoices = Faktury
+        DeliveryNotes = Vydejky
     End Enum
 
     Public Shared Property DefaultPrintReportForGroup(ByVal ID As Integer, ByVal Group As DefaultReportGroup) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "DefaultReport_" & Group.ToString) & ""))
+            Return CInt(Val(Hodnota(ID, "DefaultReport_" & SkupinaSloupec(Group)) & ""))
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "DefaultReport_" & Group.ToString, Value)
+            Nastavit(ID, "DefaultReport_" & SkupinaSloupec(Group), Value)
         End Set
     End Property
 
@@ -970,6 +973,11 @@ Public Class Partner
         Finally
             Database.Close(cm)
         End Try
+    End Function
+
+    ''' <summary>Jmeno skupiny ve sloupci DefaultReport_*: prvni jmeno jeji hodnoty v poradi deklarace.</summary>
+    Private Shared Function SkupinaSloupec(ByVal Group As DefaultReportGroup) As String
+        Return GetType(DefaultReportGroup).GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static).First(Function(f) CInt(f.GetValue(Nothing)) = CInt(Group)).Name
     End Function
 End Class
 End Namespace

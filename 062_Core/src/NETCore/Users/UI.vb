@@ -11,7 +11,7 @@ Public Class UI
     Public Shared Function GetList(ByVal Typ As Enums.UserTypes, ByVal VcetneArchivovanych As Boolean, ByVal VcetneSkrytych As Boolean) As Collection
         Dim Result As New Collection
         Dim cm As New SqlCommand("SELECT S.ID FROM v_UZIVATELE_Seznam S LEFT JOIN UZIVATELE U ON U.ID=S.ID " &
-                                 "WHERE (@Typ<>2 OR isnull(S.Je_Zamestnanec,0)=1) AND (@Typ<>4 OR isnull(U.Is_Pokladna,0)=1) " &
+                                 "WHERE (@Typ<>2 OR isnull(S.Je_Zamestnanec,0)=1) AND (@Typ<>4 OR isnull(U.Is_Pokladna,0)=1) AND (@Typ<>5 OR isnull(U.Je_Ridic,0)=1) " &
                                  "AND (@Archiv=1 OR isnull(U.Archivace,0)=0) " &
                                  "AND (@Skryte=1 OR isnull(S.SystemHidden,0)=0) ORDER BY S.Uzivatel", Database.Connection)
         cm.Parameters.AddWithValue("@Typ", CInt(Typ))

@@ -492,5 +492,18 @@ Public Class User
     End Property
 #End Region
 
+
+    ''' <summary>Prihlaseny uzivatel ma pokladnu (UZIVATELE.Is_Pokladna = 1).</summary>
+    Public Shared ReadOnly Property MaPokladnu As Boolean
+        Get
+            Dim cm As New SqlCommand("SELECT isnull(Is_Pokladna,0) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", CurrentConnection.mdCurrent.User.ID)
+                Return Val(cm.ExecuteScalar & "") = 1
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+    End Property
 End Class
 End Namespace

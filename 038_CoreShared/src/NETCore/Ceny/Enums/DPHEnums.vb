@@ -6,6 +6,8 @@ Public Enum RefferencePriceLevel
   GroupLevel1 = 1
   GroupLevel2 = 2
     Level1 = 1
+    ' Pravidlo referencni ceny skupiny (052 Add_Polozka_Zbozi), jako prvni uroven.
+    Skupina = 1
 End Enum
 
 ''' <summary>

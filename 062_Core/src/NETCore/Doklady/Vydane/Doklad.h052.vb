@@ -19,9 +19,14 @@ Partial Public Class Doklad
     End Function
 
     ''' <summary>Doklad byl odeslan e-mailem (ma datum odeslani DOKLADY.Datum_Odeslani).</summary>
-    Public Shared Function SentByEmail(ByVal ID As Integer) As Boolean
-        Return Not IsDBNull(Sloupec(ID, "Datum_Odeslani", DBNull.Value))
-    End Function
+    Public Shared Property SentByEmail(ByVal ID As Integer) As Boolean
+        Get
+            Return Not IsDBNull(Sloupec(ID, "Datum_Odeslani", DBNull.Value))
+        End Get
+        Set(ByVal value As Boolean)
+            ZapsatSloupec(ID, "Datum_Odeslani", If(value, CObj(Now), DBNull.Value))
+        End Set
+    End Property
 
     ''' <summary>Doklad je stornovany (DOKLADY.Je_Storno = 1).</summary>
     Public Shared Function StornoDocumentSimple(ByVal ID As Integer) As Boolean

@@ -71,10 +71,18 @@ Namespace NETCore.Doklady.Vydane.Enums
         Bez_DPH = bezDani
         S_Dani = sDani
         Bez_Dane = bezDani
+        SDPH = sDani
+        BezDPH = bezDani
     End Enum
 
     Public Enum VychoziTiskopisy
         AB_DodaciList = 1
+        ''' <summary>Tiskopisy faktury (052 Tisk_Faktura): obecny, bez DPH, s DPH, pro ucetni, a dodaci list.</summary>
+        tiskDodaciList = AB_DodaciList
+        tiskFaktura = 2
+        tiskFakturaBezDPH = 3
+        tiskFakturaSDPH = 4
+        tiskFakturaProUcetni = 5
         Tisk_Zpětného_listu_Rekl = 27
     End Enum
 

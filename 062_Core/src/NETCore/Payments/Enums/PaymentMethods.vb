@@ -8,6 +8,7 @@ Public Enum PaymentMethods
     Cash = 1
     Hotove = 1
     Bank_transfer = 2
+    Trasfers = Bank_transfer
     DobirkaPresPoistovnu = 3
     Karta = 6
     Kartou = 6

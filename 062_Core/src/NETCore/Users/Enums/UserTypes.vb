@@ -21,6 +21,8 @@ Public Enum UserTypes
     ObchodníZástupce = 3
     ''' <summary>Osoby s pokladnou (UZIVATELE.Is_Pokladna).</summary>
     Cashdesk = 4
+    ''' <summary>Ridici a kuryri rozvozu (UZIVATELE.Je_Ridic).</summary>
+    RidicKurýr = 5
     Pokladník = Cashdesk
     ''' <summary>Vsechny osoby, jako All.</summary>
     Users = All

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-Namespace NETCore
+Namespace NETCore.ServiceTools
 ''' <summary>
 ''' Vyjimky databazovych triggeru: po dobu zmeny zaznamu ID se pro nej zapise vyjimka daneho druhu
 ''' (SYSTEM_TriggerExceptions), kterou trigger cte a zaznam preskoci; po zmene se vyjimka odstrani.
