@@ -129,3 +129,43 @@ CREATE TABLE DOPRAVA_Zasilkovna_Pobocky (
     Nazev nvarchar(200) NULL
 )
 GO
+
+-- An issued document's Intrastat data (Core Intrastat.UI.UIShowInvoiceOptions).
+ALTER TABLE DOKLADY ADD
+    Intrastat_DeliveryTerms nvarchar(10) NULL,
+    Intrastat_Transaction nvarchar(10) NULL,
+    Intrastat_Transport nvarchar(10) NULL,
+    Intrastat_StatSymbol nvarchar(10) NULL
+GO
+
+-- The columns an issued document's item dialogs (Add_Polozka_*, their price panel ctlCeny) and
+-- the item list read and write: the item's text, rate, warranty, stock flags, unit, VAT and the
+-- prices and discounts in the home and the document's currency.
+ALTER TABLE DOKLADY_Polozky ADD
+    Nazev_2 nvarchar(80) NULL,
+    Kurz float NULL,
+    Zaruka_Dny int NULL,
+    Zaruka_Mesice int NULL,
+    Zaruka_Roky int NULL,
+    PrijmoutNaSklad int NULL,
+    PrijmutoNaSklad int NULL,
+    Je_Zaokrouhleni int NULL,
+    AST_Zaloha_Dodano int NULL,
+    ID_Doklad_2 int NULL,
+    ID_Vozidlo int NULL,
+    ID_MJednotka int NULL,
+    ID_DPH int NULL,
+    DPHSazba float NULL,
+    Cena_MJ_Cizi float NULL,
+    Cena_MJ_DPH float NULL,
+    Cena_MJ_Pult float NULL,
+    Cena_MJ_PoSleve_Cizi float NULL,
+    Cena_Celkem float NULL,
+    Cena_Celkem_Cizi float NULL,
+    Cena_Celkem_DPH float NULL,
+    Cena_Celkem_DPH_Cizi float NULL,
+    Cena_Celkem_PoSleve_Cizi float NULL,
+    Sleva_Castka float NULL,
+    Sleva_Castka_Cizi float NULL,
+    Sleva_Procenta float NULL
+GO

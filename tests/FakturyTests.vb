@@ -19,6 +19,8 @@ Public Class FakturyTests
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
         Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
         Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        ' The state the start leaves the program in.
+        Core.CoreProperties.CoreInfo.State = Core.Enums.SystemState.AP_WORKING
         Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Mena) VALUES (N'Odběratel Faktura 052', 0, 1); SELECT SCOPE_IDENTITY()"))
         ' A message box is noted and closed, so no test waits on it.
         AddHandler Watch.Tick, Sub()
@@ -95,6 +97,44 @@ Public Class FakturyTests
             Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", IDReport)
             Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", IDPokladni)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' A text item added to the invoice in its dialog (Add_Polozka_text on a new item row, as the
+    ''' item list makes it): name, quantity and price from the dialog and its price panel (ctlCeny).
+    ''' A nameless item is refused and the dialog stays open; cancelled, the new row goes again.
+    ''' </summary>
+    <Fact>
+    Public Sub Polozka_AddsATextItemAndRefusesOneWithoutAName()
+        Dim ID = Faktura()
+        For Each Nazev In {"Montáž", ""}
+            Dim IDPolozka = Core.NETCore.Database.NewID("DOKLADY_Polozky")
+            Value("UPDATE DOKLADY_Polozky SET ID_Typ=7, ID_Doklad=" & ID & ", ID_DruhPohybu=2, Kurz=1 WHERE ID=@ID", IDPolozka)
+            Using Frm As New IxleZa.Vydej.Add_Polozka_text(IDPolozka, ID, 1, 1, Partner, 1, True, False, "", False)
+                Frm.Show()
+                Application.DoEvents()
+                Find(Of Control)(Frm, "TxtPolozka").Text = Nazev
+                Dim Ceny = Find(Of IxleZa.Vydej.ctlCeny)(Frm, "CtlCeny1")
+                ' VAT rate 21 % and unit "kus", picked in the price panel.
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboSazbaDPH").Value = 1
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboMJednotky").Value = 3
+                Ceny.Mnozstvi = 3
+                Ceny.CenaMO = 40
+                Find(Of Button)(Frm, "BtnOK").PerformClick()
+                Application.DoEvents()
+                If Nazev = "" Then
+                    Assert.True(Frm.Visible)
+                    Find(Of Button)(Frm, "BtnStorno").PerformClick()
+                    Application.DoEvents()
+                    Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka)))
+                Else
+                    Assert.Equal("Montáž", CStr(Value("SELECT Nazev_2 FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka)))
+                    Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi_Vydej FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka)))
+                    Assert.Equal(120.0, CDbl(Value("SELECT Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka)))
+                End If
+            End Using
+        Next
+        Assert.Single(Shown)
     End Sub
 
     <Fact>

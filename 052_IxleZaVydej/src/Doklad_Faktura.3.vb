@@ -145,7 +145,7 @@ Partial Public Class Doklad_Faktura
     End Sub
 
     Private Sub btnZmeny_Click(sender As Object, e As EventArgs) Handles btnZmeny.Click
-        ChangeLog.UI.ShowChangeLog(RecordTypes.DokladyVydane, ID, Me)
+        NETCore.ChangeLog.UI.ShowChangeLog(RecordTypes.DokladyVydane, ID, Me)
     End Sub
 
     Private Sub CboDoprava_ValueChanged(sender As Object, e As EventArgs) Handles CboDoprava.ValueChanged

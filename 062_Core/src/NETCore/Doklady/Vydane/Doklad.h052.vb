@@ -172,5 +172,45 @@ Partial Public Class Doklad
         Return True
     End Function
 
+    ''' <summary>
+    ''' Kopie vydaneho dokladu ID jako novy doklad druhu Druh (dnesni datum, uzivatel a stredisko
+    ''' relace): s Negate se polozky zapisi zaporne (dobropis, storno doklad), se Storno je nova kopie
+    ''' storno dokladem dokladu ID (StornoDoklad), s Polozky se kopiruji polozky (s odkazem na puvodni
+    ''' polozku), s Adresy adresy odberatele a prijemce, s Poznamka poznamka. Vraci ID noveho dokladu.
+    ''' </summary>
+    Public Shared Function Copy(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal Druh As Enums.Druhy, ByVal Negate As Boolean, ByVal Storno As Boolean, ByVal Polozky As Boolean, ByVal Adresy As Boolean, ByVal Poznamka As Boolean) As Integer
+        Dim Adr As String = "Adresa_ODB_Nazev, Adresa_ODB_Ulice, Adresa_ODB_Mesto, Adresa_ODB_PSC, Adresa_ODB_ICO, Adresa_ODB_DIC, Adresa_PRJ_Nazev, Adresa_PRJ_Ulice, Adresa_PRJ_Mesto, Adresa_PRJ_PSC"
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Doprava, ID_Stredisko, ID_Sklad, ID_Uzivatel, ID_Mena, ID_Mena_Cizi, Kurz, Kurz2, Je_Zahranicni, TypCeny, ID_OriginDocument, StornoDoklad, Castka, Castka_Celkem, Poznamka" & If(Adresy, ", " & Adr, "") & ") " &
+                                 "SELECT ID_TypDokladu, @Druh, getdate(), ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Doprava, @Stredisko, @Sklad, @Uzivatel, ID_Mena, ID_Mena_Cizi, Kurz, Kurz2, Je_Zahranicni, TypCeny, ID, @Storno, 0, 0, " & If(Poznamka, "Poznamka", "''") & If(Adresy, ", " & Adr, "") & " FROM DOKLADY WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
+        Dim NoveID As Integer
+        Try
+            cm.Parameters.AddWithValue("@Druh", CInt(Druh))
+            cm.Parameters.AddWithValue("@Stredisko", Session.IDStredisko)
+            cm.Parameters.AddWithValue("@Sklad", Session.IDSklad)
+            cm.Parameters.AddWithValue("@Uzivatel", CurrentConnection.mdCurrent.User.ID)
+            cm.Parameters.AddWithValue("@Storno", If(Storno, ID, -1))
+            cm.Parameters.AddWithValue("@ID", ID)
+            NoveID = CInt(Val(cm.ExecuteScalar & ""))
+        Finally
+            Database.Close(cm)
+        End Try
+        If NoveID < 1 Then Return -1
+        If Polozky Then
+            Dim Znamenko As String = If(Negate, "-1", "1")
+            cm = New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_DruhPohybu, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_OriginItem) " &
+                                "SELECT @Novy, ID_Typ, ID_DruhPohybu, ID_Produkt, ID_SkladKarta, ID_MJ, " & Znamenko & " * isnull(Mnozstvi_Vydej,0), Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, " & Znamenko & " * isnull(Cena_Celkem_PoSleve,0), SlevaProcenta, Poznamka, ID_Prodejce, ID " &
+                                "FROM DOKLADY_Polozky WHERE ID_Doklad=@ID ORDER BY ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Novy", NoveID)
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End If
+        PrepocetDokladu(NoveID)
+        Return NoveID
+    End Function
+
 End Class
 End Namespace
