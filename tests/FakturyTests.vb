@@ -151,6 +151,57 @@ Public Class FakturyTests
         Assert.Equal(250.0, CDbl(Value("SELECT sum(Cena_Celkem_PoSleve) FROM DOKLADY_Polozky_Storno WHERE ID_Doklad=@ID", ID)))
     End Sub
 
+    ''' <summary>
+    ''' Storno with the delivery notes detached, not cancelled: the note and its item leave the
+    ''' invoice as they are (ID_Doklad -1), the invoice's own items are emptied.
+    ''' </summary>
+    <Fact>
+    Public Sub Storno_DetachesTheDeliveryNotesWhenAsked()
+        Dim ID = Faktura()
+        Dim Vydejka = CInt(Value("INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, ID_Doklad) VALUES (2, getdate(), @ID); SELECT SCOPE_IDENTITY()", ID))
+        Dim ZVydejky = CInt(Value("SELECT min(ID) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID))
+        Try
+            Value("UPDATE DOKLADY_Polozky SET ID_Prijemka=" & Vydejka & " WHERE ID=@ID", ZVydejky)
+            Using Frm As New IxleZa.Vydej.Doklad_Storno(ID, True)
+                Frm.Show()
+                Find(Of Control)(Frm, "cb_duvodstorna").Text = "Fakturováno jinému odběrateli"
+                Find(Of RadioButton)(Frm, "OptOdpojitVydejky").Checked = True
+                Find(Of Button)(Frm, "BtnOK").PerformClick()
+                Application.DoEvents()
+            End Using
+            Assert.Equal(1, CInt(Value("SELECT Je_Storno FROM DOKLADY WHERE ID=@ID", ID)))
+            Assert.Equal(-1, CInt(Value("SELECT ID_Doklad FROM DOKLADY_Prijemky WHERE ID=@ID", Vydejka)))
+            Assert.Equal(0, CInt(Value("SELECT isnull(Je_Storno,0) FROM DOKLADY_Prijemky WHERE ID=@ID", Vydejka)))
+            Assert.Equal(-1, CInt(Value("SELECT ID_Doklad FROM DOKLADY_Polozky WHERE ID=@ID", ZVydejky)))
+            Assert.Equal(2.0, CDbl(Value("SELECT Mnozstvi_Vydej FROM DOKLADY_Polozky WHERE ID=@ID", ZVydejky)))
+            Assert.Equal(0.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
+        Finally
+            Value("DELETE FROM DOKLADY_Polozky WHERE ID=@ID", ZVydejky)
+            Value("DELETE FROM DOKLADY_Prijemky WHERE ID=@ID", Vydejka)
+        End Try
+    End Sub
+
+    ''' <summary>With the user's setting to always choose the payment, printing without a chosen way of payment is refused.</summary>
+    <Fact>
+    Public Sub Tisk_RefusesToPrintWithoutAWayOfPayment()
+        Dim ID = Faktura()
+        Core.Settings.User.UserInterface.AllwaysChosePayment(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000021 AND SET_IDUser=1")
+        Try
+            Using Frm As New IxleZa.Vydej.Tisk_Faktura(ID)
+                Frm.Show()
+                Application.DoEvents()
+                Find(Of Button)(Frm, "BtnTisk").PerformClick()
+                Application.DoEvents()
+                Assert.True(Frm.Visible)
+            End Using
+            Assert.Single(Shown)
+            Assert.Equal(0, CInt(Value("SELECT isnull(Printed,0) FROM DOKLADY WHERE ID=@ID", ID)))
+        Finally
+            Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000021 AND SET_IDUser=1")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Storno_RefusesAPaidInvoiceAndAnEmptyReason()
         Dim Zaplacena = Faktura()
