@@ -15,7 +15,8 @@ Partial Public Class PokladniDoklad
 
     ''' <summary>
     ''' Vytvori prijmovy pokladni doklad (DOKLADY_PrijmoveDoklady) k vydanemu dokladu IDDoklad na jeho
-    ''' odberatele, na Castka (0 = zbyva uhradit) v mene dokladu, s cislem z rady prijmovych dokladu.
+    ''' odberatele (prijem, ID_Druh 1), na Castka (0 = zbyva uhradit) v mene dokladu, s cislem z rady prijmovych
+    ''' pokladnich dokladu (pro kazdou radu Rada).
     ''' S Uhradit zapise i uhradu dokladu timto pokladnim dokladem. Vraci ID pokladniho dokladu; -1,
     ''' kdyz neni co uhradit.
     ''' </summary>
@@ -25,13 +26,12 @@ Partial Public Class PokladniDoklad
         If Castka = 0 Then Return -1
         Dim IDMena As Integer = If(c.IDMenaCizi > 0, c.IDMenaCizi, c.IDMena)
         Dim Cmd As New SqlCommand("INSERT INTO DOKLADY_PrijmoveDoklady (ID_Kontakt, Cislo, Castka, Castka_Cela, Castka_Hal, Castka_Zakladni, Kurz, ID_Druh, ID_Mena, ID_MenaZakladni, ID_Doklad, ID_Uzivatel, ID_TypOdberatele, ID_Zamestnanec, Datum, Je_Storno, Ucel, Poznamka) " &
-                                  "SELECT ID_Kontakt, @Cislo, @Castka, @Castka, 0, @Castka * @Kurz, @Kurz, @Rada, @Mena, ID_Mena, ID, @Uzivatel, 0, -1, getdate(), 0, Cislo_Dokladu, '' FROM DOKLADY WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
+                                  "SELECT ID_Kontakt, @Cislo, @Castka, @Castka, 0, @Castka * @Kurz, @Kurz, 1, @Mena, ID_Mena, ID, @Uzivatel, 0, -1, getdate(), 0, Cislo_Dokladu, '' FROM DOKLADY WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
         Dim ID As Integer
         Try
             Cmd.Parameters.AddWithValue("@Cislo", DocumentSeries.Series.GetFinalSeries(Session, DocumentSeries.Enums.DocumentType.IncomeSaleDoc).Number)
             Cmd.Parameters.AddWithValue("@Castka", Castka)
             Cmd.Parameters.AddWithValue("@Kurz", c.Kurz)
-            Cmd.Parameters.AddWithValue("@Rada", CInt(Rada))
             Cmd.Parameters.AddWithValue("@Mena", IDMena)
             Cmd.Parameters.AddWithValue("@Uzivatel", CurrentConnection.mdCurrent.User.ID)
             Cmd.Parameters.AddWithValue("@ID", IDDoklad)
