@@ -917,6 +917,10 @@ Public Class IFormMainBar
         ' Statistiky (041): vlastni interval (editory data se nenastavuji), mesic.
         Interval = 0
         Mesic = LastMonth
+        ' Prepocet cen dokladu (052): vybrany mesic, tedy mesic predchazejici.
+        C_SelectedMonth = LastMonth
+        ' Vsechny doklady od pocatku (editor faktury 052): editory data se nenastavuji.
+        Historical = 0
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -312,7 +312,7 @@ Public Class Add_Polozka_Bonus
             rdr = cmd.ExecuteReader
 
             If rdr.Read Then
-                Dim Total As DateTime = Doklady.Vydane.Doklad.Datum(iIDDoklad)
+                Dim Total As Date = Doklady.Vydane.Doklad.Datum(iIDDoklad)
 
                 Total = Total.AddYears(Val(rdr("Zaruka_Roky") & ""))
                 Total = Total.AddMonths(Val(rdr("Zaruka_Mesice") & ""))
@@ -436,7 +436,7 @@ Public Class Add_Polozka_Bonus
     ''' larger value is cancelled and replaced by the available amount.
     ''' </summary>
     Private Sub CtlCeny1_ValidateMnozstvi(ByRef Cancel As Boolean, ByRef Value As Double) Handles CtlCeny1.ValidateMnozstvi
-        Dim p As Warehouse.SkladoveKarty.ZustatekSkladoveKarty = Warehouse.SkladoveKarty.Karta.MJZustatek(CtlProductGroup1.IDPodprodukt, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad)
+        Dim p As [Shared].NETCore.Sklad.SkladoveKarty.ZustatekSkladoveKarty = Warehouse.SkladoveKarty.Karta.MJZustatek(CtlProductGroup1.IDPodprodukt, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad)
 
         If CtlCeny1.Mnozstvi > p.MJDispozice Then
             Cancel = True

@@ -141,11 +141,11 @@ Partial Public Class Doklad_Faktura
 
 
     Private Sub btnIntrastat_Click(sender As Object, e As EventArgs) Handles btnIntrastat.Click
-        UIShowInvoiceOptions(ID)
+        NETCore.Intrastat.UI.UIShowInvoiceOptions(ID)
     End Sub
 
     Private Sub btnZmeny_Click(sender As Object, e As EventArgs) Handles btnZmeny.Click
-        ChangeLog.UI.ShowChangeLog(RecordTypes.DokladyVydane, ID, Me)
+        NETCore.ChangeLog.UI.ShowChangeLog(RecordTypes.DokladyVydane, ID, Me)
     End Sub
 
     Private Sub CboDoprava_ValueChanged(sender As Object, e As EventArgs) Handles CboDoprava.ValueChanged

@@ -505,5 +505,17 @@ Public Class User
     Public Shared Function SQL_ByUserRoleFilter(ByVal Pouzit As Boolean, ByVal Sekce As RoleSectionFilter) As String
         Return SQL_ByUserRoleFilter(Pouzit, Sekce, "", "", "", "")
     End Function
+    ''' <summary>Prihlaseny uzivatel ma pokladnu (UZIVATELE.Is_Pokladna = 1).</summary>
+    Public Shared ReadOnly Property MaPokladnu As Boolean
+        Get
+            Dim cm As New SqlCommand("SELECT isnull(Is_Pokladna,0) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", CurrentConnection.mdCurrent.User.ID)
+                Return Val(cm.ExecuteScalar & "") = 1
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+    End Property
 End Class
 End Namespace

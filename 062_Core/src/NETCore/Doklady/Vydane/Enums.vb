@@ -40,6 +40,12 @@ Namespace NETCore.Doklady.Vydane.Enums
         Dobropisovy = 8
         Dobropis_Vydany = 8
         Prijata_faktura = 1
+        ''' <summary>Pokladni doklad (uctenka, tistena i na fiskalni pokladne) je paragon.</summary>
+        Pokladni_doklad = Paragon
+        Pokladni = Paragon
+        Dobropis = DOB
+        DobropisFaktury = DOB
+        Dobropisni_Faktura = DOB
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
@@ -51,6 +57,8 @@ Namespace NETCore.Doklady.Vydane.Enums
         Prijate = 1
         Vydane = 2
         Dobropisy = 2
+        ''' <summary>Maloobchodni prodejka (paragon) je vydany doklad.</summary>
+        Maloobchodni_prodejka = Vydane
     End Enum
 
     ''' <summary>Vychozi tiskopisy vydanych dokladu (NETCore.Documents.Settings.Printing.IDBaseReport).</summary>
@@ -63,10 +71,18 @@ Namespace NETCore.Doklady.Vydane.Enums
         Bez_DPH = bezDani
         S_Dani = sDani
         Bez_Dane = bezDani
+        SDPH = sDani
+        BezDPH = bezDani
     End Enum
 
     Public Enum VychoziTiskopisy
         AB_DodaciList = 1
+        ''' <summary>Tiskopisy faktury (052 Tisk_Faktura): obecny, bez DPH, s DPH, pro ucetni, a dodaci list.</summary>
+        tiskDodaciList = AB_DodaciList
+        tiskFaktura = 2
+        tiskFakturaBezDPH = 3
+        tiskFakturaSDPH = 4
+        tiskFakturaProUcetni = 5
         Tisk_Zpětného_listu_Rekl = 27
     End Enum
 
@@ -74,6 +90,27 @@ Namespace NETCore.Doklady.Vydane.Enums
     ''' <summary>Typy položek dokladů (DOKLADY_Polozky.ID_Typ, DOKLADY_Polozky_Typy).</summary>
     Public Enum TypPolozky
         Zbozi = 1
+        ''' <summary>Typy polozek, jak je ciselne bere Core.Shared Doklady.Enums.TypPolozky; textova polozka je typ 7.</summary>
+        PolozkaZbozi = Zbozi
+        Dobropis_zbozi = Zbozi
+        Sluzba = 2
+        Text = 7
+        Typ7 = 7
+        Sleva = 15
+        Zaloha = 21
+        Korekce = 999
+        ''' <summary>Bonusova polozka (body bonusoveho programu); ctlPolozkyDokladu ji otevira cislem 600.</summary>
+        Bonus = 600
+        ''' <summary>Cenove rady polozky, podle nichz ctlCeny omezuje upravu ceny; do DOKLADY_Polozky se neukladaji.</summary>
+        Velkoobchod = 1001
+        Maloobchod = 1002
+        Pokladni = 1003
+    End Enum
+
+    ''' <summary>Smer pohybu polozky dokladu (DOKLADY_Polozky.ID_DruhPohybu): prijem 1 (zaloha), vydej 2.</summary>
+    Public Enum TypPohybu
+        Prijem = 1
+        Vydej = 2
     End Enum
 
 End Namespace

@@ -1,0 +1,219 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+
+''' <summary>
+''' 052 Vydej, issued invoices, on the SQL Server stand-in: an invoice of two items for a partner,
+''' cancelled in the storno dialog (Doklad_Storno: sp_DOKLADY_Storno step by step, the items kept in
+''' the removed-items list), and the dialog's refusals of a paid invoice and of an empty reason.
+''' </summary>
+<Collection("Start")>
+Public Class FakturyTests
+    Implements IDisposable
+
+    Private ReadOnly Partner As Integer
+    Private ReadOnly Shown As New List(Of String)
+    Private ReadOnly Watch As New Timer With {.Interval = 100}
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        ' The state the start leaves the program in.
+        Core.CoreProperties.CoreInfo.State = Core.Enums.SystemState.AP_WORKING
+        Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Mena) VALUES (N'Odběratel Faktura 052', 0, 1); SELECT SCOPE_IDENTITY()"))
+        ' A message box is noted and closed, so no test waits on it.
+        AddHandler Watch.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).ToList
+                                       Shown.Add(f.Text)
+                                       f.Close()
+                                   Next
+                               End Sub
+        Watch.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Watch.Dispose()
+        Dim Doklady As String = "(SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")"
+        Value("DELETE FROM DOKLADY_Polozky_Storno WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt=" & Partner)
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID=" & Partner)
+    End Sub
+
+    ''' <summary>An invoice of the partner with two goods items (2 x 100 and 1 x 50), its total recalculated.</summary>
+    Private Function Faktura() As Integer
+        Dim ID = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.IDPartner = Partner, .IDPrijemce = Partner})
+        Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        For Each p In {(2.0, 100.0), (1.0, 50.0)}
+            Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(Session, ID, -1, -1, -1, p.Item1, "", 0, p.Item2, p.Item2, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+        Next
+        Core.NETCore.Doklady.Vydane.Doklad.PrepocetDokladu(ID)
+        Return ID
+    End Function
+
+    ''' <summary>Opens the storno dialog of invoice ID for a new cancellation, types Duvod and presses OK.</summary>
+    Private Function Stornovat(ID As Integer, Duvod As String) As Form
+        Dim Frm As New IxleZa.Vydej.Doklad_Storno(ID, True)
+        Frm.Show()
+        Find(Of Control)(Frm, "cb_duvodstorna").Text = Duvod
+        Find(Of Button)(Frm, "BtnOK").PerformClick()
+        Application.DoEvents()
+        Return Frm
+    End Function
+
+    ''' <summary>
+    ''' Tisk_Faktura of a cash invoice, as the editor opens it: the invoice goes to the print server's
+    ''' queue in the chosen form of print group 3 and is marked printed; paid in the cash register, it
+    ''' gets an income voucher that pays it in full.
+    ''' </summary>
+    <Fact>
+    Public Sub Tisk_PrintsTheInvoiceAndPaysItInTheCashRegister()
+        Dim ID = Faktura()
+        Value("UPDATE DOKLADY SET ID_FormaUhrady=1 WHERE ID=@ID", ID)
+        Dim Pokladna = Value("SELECT Is_Pokladna FROM UZIVATELE WHERE ID=1")
+        Dim IDReport = CInt(Value("INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies) VALUES (3, N'Faktura test 052', 0, 1); SELECT SCOPE_IDENTITY()"))
+        ' The income voucher's form (print group 20), which the payment in the cash register needs.
+        Dim IDPokladni = CInt(Value("INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies) VALUES (20, N'Příjmový doklad test 052', 0, 1); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("UPDATE UZIVATELE SET Is_Pokladna=1 WHERE ID=1")
+            Using Frm As New IxleZa.Vydej.Tisk_Faktura(ID)
+                Frm.Show()
+                Application.DoEvents()
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Frm, "CboDokument").Value = IDReport
+                Find(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(Frm, "chkNetisDokladProUcetnictvi").Checked = True
+                Find(Of RadioButton)(Frm, "optUhradaPokladna").Checked = True
+                Find(Of Button)(Frm, "BtnTisk").PerformClick()
+                Application.DoEvents()
+            End Using
+            Assert.Equal(CStr(ID), CStr(Value("SELECT ReportQry FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID", IDReport)))
+            Assert.Equal(1, CInt(Value("SELECT Printed FROM DOKLADY WHERE ID=@ID", ID)))
+            Assert.Equal(250.0, CDbl(Value("SELECT Castka FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad=@ID", ID)))
+            Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(ID).Uhrada)
+        Finally
+            Value("UPDATE UZIVATELE SET Is_Pokladna=" & If(IsDBNull(Pokladna), "NULL", CStr(Pokladna)) & " WHERE ID=1")
+            Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", IDReport)
+            Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", IDPokladni)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A text item added to the invoice in its dialog (Add_Polozka_text on a new item row, as the
+    ''' item list makes it): name, quantity and price from the dialog and its price panel (ctlCeny).
+    ''' A nameless item is refused and the dialog stays open; cancelled, the new row goes again.
+    ''' </summary>
+    <Fact>
+    Public Sub Polozka_AddsATextItemAndRefusesOneWithoutAName()
+        Dim ID = Faktura()
+        For Each Nazev In {"Montáž", ""}
+            Dim IDPolozka = Core.NETCore.Database.NewID("DOKLADY_Polozky")
+            Value("UPDATE DOKLADY_Polozky SET ID_Typ=7, ID_Doklad=" & ID & ", ID_DruhPohybu=2, Kurz=1 WHERE ID=@ID", IDPolozka)
+            Using Frm As New IxleZa.Vydej.Add_Polozka_text(IDPolozka, ID, 1, 1, Partner, 1, True, False, "", False)
+                Frm.Show()
+                Application.DoEvents()
+                Find(Of Control)(Frm, "TxtPolozka").Text = Nazev
+                Dim Ceny = Find(Of IxleZa.Vydej.ctlCeny)(Frm, "CtlCeny1")
+                ' VAT rate 21 % and unit "kus", picked in the price panel.
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboSazbaDPH").Value = 1
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboMJednotky").Value = 3
+                Ceny.Mnozstvi = 3
+                Ceny.CenaMO = 40
+                Find(Of Button)(Frm, "BtnOK").PerformClick()
+                Application.DoEvents()
+                If Nazev = "" Then
+                    Assert.True(Frm.Visible)
+                    Find(Of Button)(Frm, "BtnStorno").PerformClick()
+                    Application.DoEvents()
+                    Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka)))
+                Else
+                    Assert.Equal("Montáž", CStr(Value("SELECT Nazev_2 FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka)))
+                    Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi_Vydej FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka)))
+                    Assert.Equal(120.0, CDbl(Value("SELECT Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka)))
+                End If
+            End Using
+        Next
+        Assert.Single(Shown)
+    End Sub
+
+    <Fact>
+    Public Sub Storno_CancelsTheInvoiceAndEmptiesItsItems()
+        Dim ID = Faktura()
+        Assert.Equal(250.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
+        Stornovat(ID, "Chybně vystaveno").Dispose()
+        Assert.Equal(1, CInt(Value("SELECT Je_Storno FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal("Chybně vystaveno", CStr(Value("SELECT Je_Storno_Duvod FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal(1, CInt(Value("SELECT Je_Storno_Uzivatel FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal(0.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND Mnozstvi_Vydej<>0", ID)))
+        ' The items as they were stay in the removed-items list.
+        Assert.Equal(250.0, CDbl(Value("SELECT sum(Cena_Celkem_PoSleve) FROM DOKLADY_Polozky_Storno WHERE ID_Doklad=@ID", ID)))
+    End Sub
+
+    ''' <summary>
+    ''' Storno with the delivery notes detached, not cancelled: the note and its item leave the
+    ''' invoice as they are (ID_Doklad -1), the invoice's own items are emptied.
+    ''' </summary>
+    <Fact>
+    Public Sub Storno_DetachesTheDeliveryNotesWhenAsked()
+        Dim ID = Faktura()
+        Dim Vydejka = CInt(Value("INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, ID_Doklad) VALUES (2, getdate(), @ID); SELECT SCOPE_IDENTITY()", ID))
+        Dim ZVydejky = CInt(Value("SELECT min(ID) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID))
+        Try
+            Value("UPDATE DOKLADY_Polozky SET ID_Prijemka=" & Vydejka & " WHERE ID=@ID", ZVydejky)
+            Using Frm As New IxleZa.Vydej.Doklad_Storno(ID, True)
+                Frm.Show()
+                Find(Of Control)(Frm, "cb_duvodstorna").Text = "Fakturováno jinému odběrateli"
+                Find(Of RadioButton)(Frm, "OptOdpojitVydejky").Checked = True
+                Find(Of Button)(Frm, "BtnOK").PerformClick()
+                Application.DoEvents()
+            End Using
+            Assert.Equal(1, CInt(Value("SELECT Je_Storno FROM DOKLADY WHERE ID=@ID", ID)))
+            Assert.Equal(-1, CInt(Value("SELECT ID_Doklad FROM DOKLADY_Prijemky WHERE ID=@ID", Vydejka)))
+            Assert.Equal(0, CInt(Value("SELECT isnull(Je_Storno,0) FROM DOKLADY_Prijemky WHERE ID=@ID", Vydejka)))
+            Assert.Equal(-1, CInt(Value("SELECT ID_Doklad FROM DOKLADY_Polozky WHERE ID=@ID", ZVydejky)))
+            Assert.Equal(2.0, CDbl(Value("SELECT Mnozstvi_Vydej FROM DOKLADY_Polozky WHERE ID=@ID", ZVydejky)))
+            Assert.Equal(0.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
+        Finally
+            Value("DELETE FROM DOKLADY_Polozky WHERE ID=@ID", ZVydejky)
+            Value("DELETE FROM DOKLADY_Prijemky WHERE ID=@ID", Vydejka)
+        End Try
+    End Sub
+
+    ''' <summary>With the user's setting to always choose the payment, printing without a chosen way of payment is refused.</summary>
+    <Fact>
+    Public Sub Tisk_RefusesToPrintWithoutAWayOfPayment()
+        Dim ID = Faktura()
+        Core.Settings.User.UserInterface.AllwaysChosePayment(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000021 AND SET_IDUser=1")
+        Try
+            Using Frm As New IxleZa.Vydej.Tisk_Faktura(ID)
+                Frm.Show()
+                Application.DoEvents()
+                Find(Of Button)(Frm, "BtnTisk").PerformClick()
+                Application.DoEvents()
+                Assert.True(Frm.Visible)
+            End Using
+            Assert.Single(Shown)
+            Assert.Equal(0, CInt(Value("SELECT isnull(Printed,0) FROM DOKLADY WHERE ID=@ID", ID)))
+        Finally
+            Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000021 AND SET_IDUser=1")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Storno_RefusesAPaidInvoiceAndAnEmptyReason()
+        Dim Zaplacena = Faktura()
+        Value("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka) VALUES (@ID, getdate(), 250)", Zaplacena)
+        Dim Nezaplacena = Faktura()
+        For Each c In {(Zaplacena, "Chybně vystaveno"), (Nezaplacena, "  ")}
+            Dim Frm = Stornovat(c.Item1, c.Item2)
+            Assert.True(Frm.Visible)
+            Frm.Dispose()
+            Assert.Equal(0, CInt(Value("SELECT isnull(Je_Storno,0) FROM DOKLADY WHERE ID=@ID", c.Item1)))
+            Assert.Equal(250.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", c.Item1)))
+        Next
+        Assert.Equal(2, Shown.Count)
+    End Sub
+End Class
