@@ -19,6 +19,8 @@ Public Class UctoTests
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
         Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        ' The seeded company, as the application framework sets it after the login.
+        Core.CurrentConnection.mdCurrent.IDProvozovna = 1
         Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('311901', N'Odběratelé test', 1); SELECT SCOPE_IDENTITY()")))
         Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('604901', N'Tržby test', 4); SELECT SCOPE_IDENTITY()")))
     End Sub
@@ -56,13 +58,13 @@ Public Class UctoTests
         Next
     End Function
 
-    ''' <summary>Runs Action, which opens the journal entry dialog modally; Fill gets the open dialog.</summary>
-    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.EditorZaznamu))
+    ''' <summary>Runs Action, which opens a dialog (the journal entry dialog ...) modally; Fill gets the open dialog.</summary>
+    Private Shared Sub WithDialog(Of T As Form)(Action As Action, Fill As Action(Of T))
         Dim Done As Boolean = False
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
                                       If Done Then Return
-                                      Dim Dlg = Application.OpenForms.OfType(Of Core.EditorZaznamu).LastOrDefault()
+                                      Dim Dlg = Application.OpenForms.OfType(Of T).LastOrDefault()
                                       If Dlg Is Nothing OrElse Not Dlg.Visible Then Return
                                       Done = True
                                       Fill(Dlg)
@@ -325,5 +327,124 @@ Public Class UctoTests
             Assert.Equal(1500D, CDec(Ucty("604901").Cells("ObratRokDL").Value))
             Assert.Equal("Tržby test", Ucty("604901").Cells("NazevUctu").Value & "")
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_VYKAZY_ABalanceSheetCompiledForAYearSumsTheAccountsBalancesByLine()
+        Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('221901', N'Banka test', 1); SELECT SCOPE_IDENTITY()")))
+        Dim Pohledavky = CInt(Value("INSERT INTO UCTO_SBL_Rozvaha (Nazev, Radek, JeSoucet) VALUES (N'Pohledávky test', 901, 0); SELECT SCOPE_IDENTITY()"))
+        Dim Banka = CInt(Value("INSERT INTO UCTO_SBL_Rozvaha (Nazev, Radek, JeSoucet) VALUES (N'Banka test', 902, 0); SELECT SCOPE_IDENTITY()"))
+        Dim Soucet = CInt(Value("INSERT INTO UCTO_SBL_Rozvaha (Nazev, Radek, JeSoucet, Vypocet_Alg) VALUES (N'Aktiva test', 903, 1, '" & Pohledavky & "+" & Banka & "'); SELECT SCOPE_IDENTITY()"))
+        Dim Vykaz As Integer = -1
+        Try
+            Value("UPDATE UCTO_Predkontace SET IDRadek_Rozvaha=@ID WHERE Cislo='311901'", Pohledavky)
+            Value("UPDATE UCTO_Predkontace SET IDRadek_Rozvaha=@ID WHERE Cislo='221901'", Banka)
+            ' An invoice of 1000, 400 of it paid to the bank; the entry of the year before is left out.
+            Value("INSERT INTO UCTO_Denik (Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka) VALUES " &
+                  "('20250610', '311901', '604901', 1000, 1000), ('20250701', '221901', '311901', 400, 400), ('20241231', '311901', '604901', 50, 50)")
+            Using F = Open(New FrmVykazy)
+                Dim Seznam = Find(Of Vykaz_Rozvaha_Seznam)(F, "Vykaz_Rozvaha_Seznam1")
+                WithDialog(Of Add_Rozvaha)(Sub() ClickTool(Seznam, "Nová"),
+                                           Sub(Dlg)
+                                               Find(Of Ixleza.Controls.IStandardOption)(Dlg, "OptRok").Checked = True
+                                               Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboRok").Value = 2025
+                                               Find(Of Ixleza.Controls.IStandardButton)(Dlg, "BtnOK").PerformClick()
+                                           End Sub)
+                Vykaz = CInt(Value("SELECT max(ID) FROM UCTO_VYKAZ_Rozvaha"))
+                Rows(Find(Of UltraGrid)(Seznam, "Grd")).Single(Function(x) CInt(x.Cells("ID").Value) = Vykaz).Selected = True
+                Application.DoEvents()
+                Dim Radky = Rows(Find(Of UltraGrid)(Find(Of Vykaz_Rozvaha)(F, "Vykaz_Rozvaha1"), "Grd")).ToDictionary(Function(x) x.Cells("Nazev").Value & "")
+                Assert.Equal(600D, CDec(Radky("Pohledávky test").Cells("Hodnota_Sledovana").Value))
+                Assert.Equal(400D, CDec(Radky("Banka test").Cells("Hodnota_Sledovana").Value))
+                Assert.Equal(1000D, CDec(Radky("Aktiva test").Cells("Hodnota_Sledovana").Value))
+            End Using
+        Finally
+            Value("DELETE FROM UCTO_VYKAZ_Rozvaha_Polozky WHERE ID_Rozvaha=@ID; DELETE FROM UCTO_VYKAZ_Rozvaha WHERE ID=@ID", Vykaz)
+            Value("DELETE FROM UCTO_SBL_Rozvaha WHERE Radek IN (901, 902, 903)")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub KONTROLNI_HLASENI_ANewStatementSortsTheMonthsIssuedInvoicesIntoSectionsA4AndA5()
+        Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC, Stat) VALUES (N'Odběratel KH test', 'CZ11223344', 5); SELECT SCOPE_IDENTITY()"))
+        Dim Doklady As New List(Of Integer)
+        Dim Hlaseni As Integer = -1
+        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            ' An invoice over 10 000 with VAT goes to A4, one under it to A5.
+            For Each Castka In {20000, 1000}
+                Dim ID = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, Datum_ZdanPlneni, ID_Kontakt, ID_TypDokladu, ID_DruhDokladu) VALUES ('FV-KH-" & Castka & "', getdate(), getdate(), @ID, 2, 1); SELECT SCOPE_IDENTITY()", Partner))
+                Value("INSERT INTO DOKLADY_DPH (ID_Doklad, Sazba, Zaklad, Dan, SDani) VALUES (@ID, 21, " & Castka & ", " & Castka * 21 / 100 & ", " & Castka * 121 / 100 & ")", ID)
+                Doklady.Add(ID)
+            Next
+            ' The month's bounds are text that the Czech system reads as dates.
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+            Using F = Open(New frmKontrolniHlaseni)
+                ' No manual totals of section C: the editors stand at 0 (the stand-in's editor starts empty).
+                For Each Pole In {"ZS", "SS"}
+                    Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmZaklady_Dane_A4_A5_" & Pole & "Rucni").Value = 0
+                    Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmZaklady_Dane_B2_B3_" & Pole & "Rucni").Value = 0
+                Next
+                WithDialog(Of frmNove)(Sub() ClickTool(Find(Of ctlHlavni)(F, "CtlHlavni"), "Nová"),
+                                       Sub(Dlg)
+                                           Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cboRok").Value = Now.Year
+                                           Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboMesic").Value = Now.Month
+                                           Find(Of Ixleza.Controls.IStandardButton)(Dlg, "BtnOK").PerformClick()
+                                       End Sub)
+                Hlaseni = F.IDKh
+            End Using
+            Assert.Equal(Now.Month, CInt(Value("SELECT Mesic FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)))
+            Assert.Equal("4", Value("SELECT convert(varchar(10), ID_Sekce) FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=" & Hlaseni & " AND ID_Dokladu=@ID", Doklady(0)))
+            Assert.Equal("5", Value("SELECT convert(varchar(10), ID_Sekce) FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=" & Hlaseni & " AND ID_Dokladu=@ID", Doklady(1)))
+            ' Section C: the bases of A4 and A5 at the standard rate.
+            Assert.Equal(21000D, CDec(Value("SELECT Zaklady_Dane_A4_A5_ZS FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Sekce=9 AND ID_Kontrolni_Hlaseni=@ID", Hlaseni)))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Kultura
+            Value("DELETE FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=@ID; DELETE FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)
+            For Each ID In Doklady
+                Value("DELETE FROM DOKLADY_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", ID)
+            Next
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DPH_PREHLED_PLNENI_TheTaxReturnPrintedForAMonthSumsItsVatEntriesByLine()
+        Dim Report As Integer
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("INSERT INTO PRINT_Report (ID_Skupina, Nazev, Report) VALUES (72, N'Přiznání DPH', @R); SELECT SCOPE_IDENTITY()", cn)
+            cm.Parameters.AddWithValue("@R", Text.Encoding.UTF8.GetBytes("<Report Title=""Přiznání DPH""><Table Name=""UCTO_DPH_VYKAZ_DanovePriznani"" /></Report>"))
+            Report = CInt(cm.ExecuteScalar())
+        End Using
+        Dim Vykaz As Integer = -1
+        Try
+            Value("INSERT INTO UCTO_DPH (Datum, Zaklad, Dan, ID_Radek) VALUES ('20250910', 1000, 210, 1), ('20250920', 500, 105, 1), ('20250915', 200, 24, 2), ('20251001', 9000, 1890, 1)")
+            Using F = Open(New FrmPrehledPlneniDPH)
+                ClickTool(Find(Of DenikDPH)(F, "DenikDPH1"), "Tisk")
+                Dim Volba = Application.OpenForms.OfType(Of Tisk_DPH_Volba).Last()
+                Dim Sestavy = Find(Of DPH_Sestavy)(Volba, "DpH_Sestavy1")
+                Rows(Find(Of UltraGrid)(Sestavy, "Grd")).Single(Function(x) CInt(x.Cells("ID").Value) = 1).Selected = True
+                Application.DoEvents()
+                Sestavy.Run()
+                Dim Tisk = Application.OpenForms.OfType(Of Tisk_DPH_DanovePriznani).Last()
+                Find(Of Ixleza.Controls.IStandardOption)(Tisk, "OptMesic").Checked = True
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboRok_Mesic").Value = 2025
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboMesic").Value = 9
+                Find(Of Ixleza.Controls.IStandardButton)(Tisk, "BtnNahled").PerformClick()
+                Application.DoEvents()
+                Vykaz = CInt(Value("SELECT max(ID) FROM UCTO_DPH_VYKAZ_DanovePriznani"))
+                For Each Radek In {"1|1500.00|315.00", "2|200.00|24.00"}
+                    Assert.Equal(Radek, Value("SELECT convert(varchar(10), ID_Radek) + '|' + convert(varchar(20), Zaklad) + '|' + convert(varchar(20), Dan) FROM UCTO_DPH_VYKAZ_DanovePriznani_Polozky WHERE ID_Vykaz=@ID AND ID_Radek=" & Radek.Split("|"c)(0), Vykaz))
+                Next
+                Assert.Equal(9, CInt(Value("SELECT Obdobi_Mesic FROM UCTO_DPH_VYKAZ_DanovePriznani WHERE ID=@ID", Vykaz)))
+            End Using
+            For Each Okno In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
+                Okno.Close()
+            Next
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID_Doklad IS NULL AND Datum >= '20250901' AND Datum < '20251101'")
+            Value("DELETE FROM UCTO_DPH_VYKAZ_DanovePriznani_Polozky WHERE ID_Vykaz=@ID; DELETE FROM UCTO_DPH_VYKAZ_DanovePriznani WHERE ID=@ID", Vykaz)
+            Value("DELETE FROM PRINT_Report WHERE ID=@ID", Report)
+        End Try
     End Sub
 End Class
