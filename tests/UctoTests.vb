@@ -39,11 +39,16 @@ Public Class UctoTests
         Return F
     End Function
 
-    ''' <summary>Clicks the shown toolbar item with this caption, as the user does.</summary>
+    ''' <summary>Clicks the shown toolbar or toolbar menu item with this caption, as the user does.</summary>
     Private Shared Sub ClickTool(C As Control, Caption As String)
         Dim Items As New List(Of ToolStripItem)
         For Each s In All(C).OfType(Of ToolStrip)()
             Items.AddRange(s.Items.Cast(Of ToolStripItem))
+        Next
+        ' and those of the toolbars' menus
+        For i = 0 To Integer.MaxValue
+            If i >= Items.Count Then Exit For
+            If TypeOf Items(i) Is ToolStripDropDownItem Then Items.AddRange(DirectCast(Items(i), ToolStripDropDownItem).DropDownItems.Cast(Of ToolStripItem))
         Next
         Items.First(Function(i) i.Text = Caption AndAlso i.Enabled).PerformClick()
         Application.DoEvents()
@@ -408,43 +413,147 @@ Public Class UctoTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub DPH_PREHLED_PLNENI_TheTaxReturnPrintedForAMonthSumsItsVatEntriesByLine()
+    ''' <summary>
+    ''' Opens the VAT report Sestava (DPH_Sestavy: 1 tax return, 2 summary report, 3 tax documents) from
+    ''' DPH_PREHLED_PLNENI's print tool; Fill chooses September 2025 on its print dialog and previews it, with a
+    ''' report of print group Skupina in place. Returns the compiled report's ID in Tabulka.
+    ''' </summary>
+    Private Shared Function SestavaDPH(Of T As Form)(Sestava As Integer, Skupina As Integer, Tabulka As String, Fill As Action(Of T)) As Integer
         Dim Report As Integer
         Using cn = Core.NETCore.Database.Connection
-            Dim cm As New SqlClient.SqlCommand("INSERT INTO PRINT_Report (ID_Skupina, Nazev, Report) VALUES (72, N'Přiznání DPH', @R); SELECT SCOPE_IDENTITY()", cn)
-            cm.Parameters.AddWithValue("@R", Text.Encoding.UTF8.GetBytes("<Report Title=""Přiznání DPH""><Table Name=""UCTO_DPH_VYKAZ_DanovePriznani"" /></Report>"))
+            Dim cm As New SqlClient.SqlCommand("INSERT INTO PRINT_Report (ID_Skupina, Nazev, Report) VALUES (@S, N'DPH', @R); SELECT SCOPE_IDENTITY()", cn)
+            cm.Parameters.AddWithValue("@S", Skupina)
+            cm.Parameters.AddWithValue("@R", Text.Encoding.UTF8.GetBytes("<Report Title=""DPH""><Table Name=""" & Tabulka & """ /></Report>"))
             Report = CInt(cm.ExecuteScalar())
         End Using
-        Dim Vykaz As Integer = -1
         Try
-            Value("INSERT INTO UCTO_DPH (Datum, Zaklad, Dan, ID_Radek) VALUES ('20250910', 1000, 210, 1), ('20250920', 500, 105, 1), ('20250915', 200, 24, 2), ('20251001', 9000, 1890, 1)")
             Using F = Open(New FrmPrehledPlneniDPH)
                 ClickTool(Find(Of DenikDPH)(F, "DenikDPH1"), "Tisk")
-                Dim Volba = Application.OpenForms.OfType(Of Tisk_DPH_Volba).Last()
-                Dim Sestavy = Find(Of DPH_Sestavy)(Volba, "DpH_Sestavy1")
-                Rows(Find(Of UltraGrid)(Sestavy, "Grd")).Single(Function(x) CInt(x.Cells("ID").Value) = 1).Selected = True
+                Dim Sestavy = Find(Of DPH_Sestavy)(Application.OpenForms.OfType(Of Tisk_DPH_Volba).Last(), "DpH_Sestavy1")
+                Find(Of UltraGrid)(Sestavy, "Grd").Selected.Rows.Clear()
+                Rows(Find(Of UltraGrid)(Sestavy, "Grd")).Single(Function(x) CInt(x.Cells("ID").Value) = Sestava).Selected = True
                 Application.DoEvents()
                 Sestavy.Run()
-                Dim Tisk = Application.OpenForms.OfType(Of Tisk_DPH_DanovePriznani).Last()
-                Find(Of Ixleza.Controls.IStandardOption)(Tisk, "OptMesic").Checked = True
-                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboRok_Mesic").Value = 2025
-                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboMesic").Value = 9
-                Find(Of Ixleza.Controls.IStandardButton)(Tisk, "BtnNahled").PerformClick()
+                Fill(Application.OpenForms.OfType(Of T).Last())
                 Application.DoEvents()
-                Vykaz = CInt(Value("SELECT max(ID) FROM UCTO_DPH_VYKAZ_DanovePriznani"))
-                For Each Radek In {"1|1500.00|315.00", "2|200.00|24.00"}
-                    Assert.Equal(Radek, Value("SELECT convert(varchar(10), ID_Radek) + '|' + convert(varchar(20), Zaklad) + '|' + convert(varchar(20), Dan) FROM UCTO_DPH_VYKAZ_DanovePriznani_Polozky WHERE ID_Vykaz=@ID AND ID_Radek=" & Radek.Split("|"c)(0), Vykaz))
-                Next
-                Assert.Equal(9, CInt(Value("SELECT Obdobi_Mesic FROM UCTO_DPH_VYKAZ_DanovePriznani WHERE ID=@ID", Vykaz)))
             End Using
             For Each Okno In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
                 Okno.Close()
             Next
+            Return CInt(Value("SELECT max(ID) FROM " & Tabulka))
+        Finally
+            Value("DELETE FROM PRINT_Report WHERE ID=@ID", Report)
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub DPH_PREHLED_PLNENI_TheTaxReturnPrintedForAMonthSumsItsVatEntriesByLine()
+        Dim Vykaz As Integer = -1
+        Try
+            Value("INSERT INTO UCTO_DPH (Datum, Zaklad, Dan, ID_Radek) VALUES ('20250910', 1000, 210, 1), ('20250920', 500, 105, 1), ('20250915', 200, 24, 2), ('20251001', 9000, 1890, 1)")
+            Vykaz = SestavaDPH(Of Tisk_DPH_DanovePriznani)(1, 72, "UCTO_DPH_VYKAZ_DanovePriznani",
+                                                          Sub(Tisk)
+                                                              Find(Of Ixleza.Controls.IStandardOption)(Tisk, "OptMesic").Checked = True
+                                                              Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboRok_Mesic").Value = 2025
+                                                              Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboMesic").Value = 9
+                                                              Find(Of Ixleza.Controls.IStandardButton)(Tisk, "BtnNahled").PerformClick()
+                                                          End Sub)
+            For Each Radek In {"1|1500.00|315.00", "2|200.00|24.00"}
+                Assert.Equal(Radek, Value("SELECT convert(varchar(10), ID_Radek) + '|' + convert(varchar(20), Zaklad) + '|' + convert(varchar(20), Dan) FROM UCTO_DPH_VYKAZ_DanovePriznani_Polozky WHERE ID_Vykaz=@ID AND ID_Radek=" & Radek.Split("|"c)(0), Vykaz))
+            Next
+            Assert.Equal(9, CInt(Value("SELECT Obdobi_Mesic FROM UCTO_DPH_VYKAZ_DanovePriznani WHERE ID=@ID", Vykaz)))
         Finally
             Value("DELETE FROM UCTO_DPH WHERE ID_Doklad IS NULL AND Datum >= '20250901' AND Datum < '20251101'")
             Value("DELETE FROM UCTO_DPH_VYKAZ_DanovePriznani_Polozky WHERE ID_Vykaz=@ID; DELETE FROM UCTO_DPH_VYKAZ_DanovePriznani WHERE ID=@ID", Vykaz)
-            Value("DELETE FROM PRINT_Report WHERE ID=@ID", Report)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DPH_PREHLED_PLNENI_TheSummaryReportSumsTheSuppliesToEachEuPartnerByKind()
+        Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC, Stat) VALUES (N'Odběratel SK test', 'SK 2020123456', 6); SELECT SCOPE_IDENTITY()"))
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, ID_Kontakt) VALUES ('FV-SH-1', '20250910', @ID); SELECT SCOPE_IDENTITY()", Partner))
+        Dim Vykaz As Integer = -1
+        Try
+            ' Goods (line 20) in two entries and services (line 21); a domestic supply (line 1) is left out.
+            Value("INSERT INTO UCTO_DPH (ID_Doklad, Datum, Zaklad, Dan, ID_Radek) VALUES (@ID, '20250910', 3000, 0, 20), (@ID, '20250911', 2000, 0, 20), (@ID, '20250912', 700, 0, 21), (@ID, '20250912', 100, 21, 1)", Doklad)
+            Vykaz = SestavaDPH(Of Tisk_DPH_SouhrnneHlaseni)(2, 71, "UCTO_DPH_VYKAZ_SouhrnneHlaseni",
+                                                           Sub(Tisk)
+                                                               Find(Of Ixleza.Controls.IStandardOption)(Tisk, "optMesic").Checked = True
+                                                               Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboRok").Value = 2025
+                                                               Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "cboMesic").Value = 9
+                                                               ' The preview button is a label; the user's click raises its Click.
+                                                               GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(Tisk, "btnPreview"), {EventArgs.Empty})
+                                                           End Sub)
+            Assert.Equal("SK2020123456|0|5000.00;SK2020123456|3|700.00", Value("SELECT DIC + '|' + convert(varchar(10), Kod_Plneni) + '|' + convert(varchar(20), Castka) FROM UCTO_DPH_VYKAZ_SouhrnneHlaseni_Polozky WHERE ID_Vykaz=@ID AND Kod_Plneni=0", Vykaz) & ";" &
+                         Value("SELECT DIC + '|' + convert(varchar(10), Kod_Plneni) + '|' + convert(varchar(20), Castka) FROM UCTO_DPH_VYKAZ_SouhrnneHlaseni_Polozky WHERE ID_Vykaz=@ID AND Kod_Plneni=3", Vykaz))
+            Assert.Equal(2, CInt(Value("SELECT count(*) FROM UCTO_DPH_VYKAZ_SouhrnneHlaseni_Polozky WHERE ID_Vykaz=@ID", Vykaz)))
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+            Value("DELETE FROM UCTO_DPH_VYKAZ_SouhrnneHlaseni_Polozky WHERE ID_Vykaz=@ID; DELETE FROM UCTO_DPH_VYKAZ_SouhrnneHlaseni WHERE ID=@ID", Vykaz)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DPH_PREHLED_PLNENI_TheTaxDocumentsListEachDocumentWithItsBaseAndTax()
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum) VALUES ('FV-DD-1', '20250910'); SELECT SCOPE_IDENTITY()"))
+        Dim Vykaz As Integer = -1
+        Try
+            Value("INSERT INTO UCTO_DPH (ID_Doklad, Datum, Zaklad, Dan, ID_Radek) VALUES (@ID, '20250910', 1000, 210, 1), (@ID, '20250910', 200, 24, 2)", Doklad)
+            Vykaz = SestavaDPH(Of Tisk_DPH_DanoveDoklady)(3, 73, "UCTO_DPH_VYKAZ_DanoveDoklady",
+                                                         Sub(Tisk)
+                                                             Find(Of Ixleza.Controls.IStandardOption)(Tisk, "OptMesic").Checked = True
+                                                             Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboRok_Mesic").Value = 2025
+                                                             Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboMesic").Value = 9
+                                                             Find(Of Ixleza.Controls.IStandardButton)(Tisk, "BtnNahled").PerformClick()
+                                                         End Sub)
+            Assert.Equal("FV-DD-1|1200.00|234.00", Value("SELECT Cislo_Dokladu + '|' + convert(varchar(20), Zaklad) + '|' + convert(varchar(20), Dan) FROM UCTO_DPH_VYKAZ_DanoveDoklady_Polozky WHERE ID_Vykaz=" & Vykaz & " AND ID_Doklad=@ID", Doklad))
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+            Value("DELETE FROM UCTO_DPH_VYKAZ_DanoveDoklady_Polozky WHERE ID_Vykaz=@ID; DELETE FROM UCTO_DPH_VYKAZ_DanoveDoklady WHERE ID=@ID", Vykaz)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_HLAVNIKNIHA_TheBalanceTransferClosesLastYearsAccountsAndOpensThisYears()
+        Dim Rok = Now.Year - 1
+        Try
+            ' Last year's invoice of 1000: the receivable is closed to 702 and opened again against 701,
+            ' the revenue closed to 710.
+            Value("INSERT INTO UCTO_Denik (Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka) VALUES ('" & Rok & "0610', '311901', '604901', 1000, 1000)")
+            Using F = Open(New FrmHlavniUcetniKniha)
+                Dim Stav As Integer = 0
+                Using Tick As New Timer With {.Interval = 100}
+                    AddHandler Tick.Tick, Sub()
+                                              Dim Dlg = Application.OpenForms.OfType(Of frmPrevodZustatku).FirstOrDefault(Function(x) x.Visible)
+                                              If Dlg Is Nothing Then Return
+                                              Dim Zprava = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name.Contains("MessageBox"))
+                                              If Stav = 0 Then
+                                                  ' The transfer button is a label; the user's click raises its Click.
+                                                  Stav = 1
+                                                  GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(Dlg, "btnSpustit"), {EventArgs.Empty})
+                                              ElseIf Stav = 1 AndAlso Zprava IsNot Nothing Then
+                                                  ' "Převod je dokončen."
+                                                  Stav = 2
+                                                  Zprava.Controls.OfType(Of Button).First().PerformClick()
+                                              ElseIf Stav = 2 AndAlso Zprava Is Nothing Then
+                                                  Stav = 3
+                                                  Dlg.Close()
+                                              End If
+                                          End Sub
+                    Tick.Start()
+                    ClickTool(F, "Převod zůstatků")
+                    Tick.Stop()
+                End Using
+                Assert.Equal(3, Stav)
+            End Using
+            Assert.Equal("702000|311901|1000.00", Value("SELECT UCT_MD_Raw + '|' + UCT_DL_Raw + '|' + convert(varchar(20), UCT_MD_Castka) FROM UCTO_Denik WHERE ID_TypOperace=2 AND UCT_DL_Raw='311901' AND Datum='" & Rok & "1231'"))
+            Assert.Equal("604901|710000|1000.00", Value("SELECT UCT_MD_Raw + '|' + UCT_DL_Raw + '|' + convert(varchar(20), UCT_MD_Castka) FROM UCTO_Denik WHERE ID_TypOperace=1 AND UCT_MD_Raw='604901' AND Datum='" & Rok & "1231'"))
+            Assert.Equal("311901|701000|1000.00", Value("SELECT UCT_MD_Raw + '|' + UCT_DL_Raw + '|' + convert(varchar(20), UCT_MD_Castka) FROM UCTO_Denik WHERE ID_TypOperace=3 AND UCT_MD_Raw='311901' AND Datum='" & (Rok + 1) & "0101'"))
+            ' Revenue accounts are not opened again.
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM UCTO_Denik WHERE ID_TypOperace=3 AND '604901' IN (UCT_MD_Raw, UCT_DL_Raw)")))
+        Finally
+            Value("DELETE FROM UCTO_Denik WHERE ID_TypOperace IN (1, 2, 3, 4, 5)")
         End Try
     End Sub
 End Class
