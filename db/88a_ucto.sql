@@ -265,7 +265,8 @@ GO
 -- sp_UCTO_Rozvaha @Typ, @IDVykaz, @Rok, @Mesic, @DatumOd, @DatumDo: compiles balance sheet @IDVykaz from
 -- the journal, for the year @Rok (@Typ 1), the year up to the end of month @Mesic (2) or the dates
 -- 'dd.MM.yyyy hh:mm:ss' @DatumOd to @DatumDo (3). Each asset and liability account's balance (assets
--- debit less credit, liabilities credit less debit) goes to its balance sheet line (IDRadek_Rozvaha;
+-- debit less credit, liabilities credit less debit; the year's closing entries, ID_TypOperace 1 and 2 of
+-- sp_UCTO_Uzaverka, left out) goes to its balance sheet line (IDRadek_Rozvaha;
 -- an adjustment account's to the line's correction), an account without a line to line -1; then each
 -- sum line (JeSoucet) gets its formula's value, lines taken in ID order.
 create or replace function dbo.sp_ucto_rozvaha(typ integer, idvykaz integer, rok integer, mesic integer, datumod text, datumdo text) returns void
@@ -287,9 +288,11 @@ begin
            sum(case when coalesce(p.jeopravkovy, 0) <> 0 then s.zustatek end)
     from dbo.ucto_predkontace p
     join (select u.ucet, sum(u.md) - sum(u.dl) as zustatek
-          from (select uct_md_raw as ucet, uct_md_castka as md, 0 as dl from dbo.ucto_denik where datum >= od and datum < do_
+          from (select uct_md_raw as ucet, uct_md_castka as md, 0 as dl from dbo.ucto_denik
+                where datum >= od and datum < do_ and coalesce(id_typoperace, 0) not in (1, 2)
                 union all
-                select uct_dl_raw, 0, uct_dl_castka from dbo.ucto_denik where datum >= od and datum < do_) u
+                select uct_dl_raw, 0, uct_dl_castka from dbo.ucto_denik
+                where datum >= od and datum < do_ and coalesce(id_typoperace, 0) not in (1, 2)) u
           group by u.ucet) s on s.ucet = p.cislo
     where p.id_typuctu in (1, 2)
     group by coalesce(p.idradek_rozvaha, -1);
