@@ -115,6 +115,38 @@ Public Class UctoTests
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Runs Action, which opens a transfer dialog T modally; Fill sets it up, its start button (a label) is
+    ''' clicked, the message "Převod je dokončen." is confirmed and the dialog closed.
+    ''' </summary>
+    Private Shared Sub Prevod(Of T As Form)(Action As Action, Fill As Action(Of T))
+        Dim Stav As Integer = 0, Zprava As String = ""
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      Dim Dlg = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                      If Dlg Is Nothing Then Return
+                                      Dim Box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name.Contains("MessageBox"))
+                                      If Stav = 0 Then
+                                          Stav = 1
+                                          Fill(Dlg)
+                                          GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(Dlg, "btnSpustit"), {EventArgs.Empty})
+                                      ElseIf Stav = 1 AndAlso Box IsNot Nothing Then
+                                          Stav = 2
+                                          Zprava = CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(Box))
+                                          Box.Controls.OfType(Of Button).First().PerformClick()
+                                      ElseIf Stav = 2 AndAlso Box Is Nothing Then
+                                          Stav = 3
+                                          Dlg.Close()
+                                      End If
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+        Assert.Equal(3, Stav)
+        Assert.Equal("Převod je dokončen.", Zprava)
+    End Sub
+
     Private Shared Function Rows(Grd As UltraGrid) As List(Of UltraGridRow)
         Return Grd.Rows.Cast(Of UltraGridRow).ToList()
     End Function
@@ -522,30 +554,7 @@ Public Class UctoTests
             ' the revenue closed to 710.
             Value("INSERT INTO UCTO_Denik (Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka) VALUES ('" & Rok & "0610', '311901', '604901', 1000, 1000)")
             Using F = Open(New FrmHlavniUcetniKniha)
-                Dim Stav As Integer = 0
-                Using Tick As New Timer With {.Interval = 100}
-                    AddHandler Tick.Tick, Sub()
-                                              Dim Dlg = Application.OpenForms.OfType(Of frmPrevodZustatku).FirstOrDefault(Function(x) x.Visible)
-                                              If Dlg Is Nothing Then Return
-                                              Dim Zprava = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name.Contains("MessageBox"))
-                                              If Stav = 0 Then
-                                                  ' The transfer button is a label; the user's click raises its Click.
-                                                  Stav = 1
-                                                  GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(Dlg, "btnSpustit"), {EventArgs.Empty})
-                                              ElseIf Stav = 1 AndAlso Zprava IsNot Nothing Then
-                                                  ' "Převod je dokončen."
-                                                  Stav = 2
-                                                  Zprava.Controls.OfType(Of Button).First().PerformClick()
-                                              ElseIf Stav = 2 AndAlso Zprava Is Nothing Then
-                                                  Stav = 3
-                                                  Dlg.Close()
-                                              End If
-                                          End Sub
-                    Tick.Start()
-                    ClickTool(F, "Převod zůstatků")
-                    Tick.Stop()
-                End Using
-                Assert.Equal(3, Stav)
+                Prevod(Of frmPrevodZustatku)(Sub() ClickTool(F, "Převod zůstatků"), Sub(Dlg) Return)
             End Using
             Assert.Equal("702000|311901|1000.00", Value("SELECT UCT_MD_Raw + '|' + UCT_DL_Raw + '|' + convert(varchar(20), UCT_MD_Castka) FROM UCTO_Denik WHERE ID_TypOperace=2 AND UCT_DL_Raw='311901' AND Datum='" & Rok & "1231'"))
             Assert.Equal("604901|710000|1000.00", Value("SELECT UCT_MD_Raw + '|' + UCT_DL_Raw + '|' + convert(varchar(20), UCT_MD_Castka) FROM UCTO_Denik WHERE ID_TypOperace=1 AND UCT_MD_Raw='604901' AND Datum='" & Rok & "1231'"))
@@ -554,6 +563,30 @@ Public Class UctoTests
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM UCTO_Denik WHERE ID_TypOperace=3 AND '604901' IN (UCT_MD_Raw, UCT_DL_Raw)")))
         Finally
             Value("DELETE FROM UCTO_Denik WHERE ID_TypOperace IN (1, 2, 3, 4, 5)")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_HLAVNIKNIHA_TheAccountSwapMovesTheYearsEntriesToTheNewAccount()
+        Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('602901', N'Služby test', 4); SELECT SCOPE_IDENTITY()")))
+        Try
+            ' This year's entry moves to 602901 on its credit side; last year's stays.
+            Value("INSERT INTO UCTO_Denik (Datum, UCT_MD, UCT_MD_Raw, UCT_DL, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka, Text) VALUES " &
+                  "(getdate(), '000-000-311901-000', '311901', '000-000-604901-000', '604901', 300, 300, N'Letos'), " &
+                  "(dateadd(year, -1, getdate()), '000-000-311901-000', '311901', '000-000-604901-000', '604901', 300, 300, N'Loni')")
+            Using F = Open(New FrmHlavniUcetniKniha)
+                Prevod(Of frmZamenaUctu)(Sub() ClickTool(F, "Záměna účtů"),
+                                         Sub(Dlg)
+                                             Find(Of Ixleza.Controls.ITextEditor)(Dlg, "txtUcetPuvodni").Text = "604901"
+                                             Find(Of Ixleza.Controls.ITextEditor)(Dlg, "txtUcetNovy").Text = "602901"
+                                             Find(Of Ixleza.Controls.IStandardCheckBox)(Dlg, "chkPrevodUctuMD").Checked = False
+                                             Find(Of Ixleza.Controls.IStandardCheckBox)(Dlg, "chkPrevodUctuDL").Checked = True
+                                         End Sub)
+            End Using
+            Assert.Equal("602901|000-000-602901-000", Value("SELECT UCT_DL_Raw + '|' + UCT_DL FROM UCTO_Denik WHERE Text=N'Letos' AND UCT_MD_Raw='311901'"))
+            Assert.Equal("604901", Value("SELECT UCT_DL_Raw FROM UCTO_Denik WHERE Text=N'Loni' AND UCT_MD_Raw='311901'"))
+        Finally
+            Value("DELETE FROM UCTO_Denik WHERE UCT_DL_Raw='602901'")
         End Try
     End Sub
 End Class
