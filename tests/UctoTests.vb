@@ -19,6 +19,8 @@ Public Class UctoTests
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
         Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        ' The seeded company, as the application framework sets it after the login.
+        Core.CurrentConnection.mdCurrent.IDProvozovna = 1
         Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('311901', N'Odběratelé test', 1); SELECT SCOPE_IDENTITY()")))
         Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('604901', N'Tržby test', 4); SELECT SCOPE_IDENTITY()")))
     End Sub
@@ -37,11 +39,16 @@ Public Class UctoTests
         Return F
     End Function
 
-    ''' <summary>Clicks the shown toolbar item with this caption, as the user does.</summary>
+    ''' <summary>Clicks the shown toolbar or toolbar menu item with this caption, as the user does.</summary>
     Private Shared Sub ClickTool(C As Control, Caption As String)
         Dim Items As New List(Of ToolStripItem)
         For Each s In All(C).OfType(Of ToolStrip)()
             Items.AddRange(s.Items.Cast(Of ToolStripItem))
+        Next
+        ' and those of the toolbars' menus
+        For i = 0 To Integer.MaxValue
+            If i >= Items.Count Then Exit For
+            If TypeOf Items(i) Is ToolStripDropDownItem Then Items.AddRange(DirectCast(Items(i), ToolStripDropDownItem).DropDownItems.Cast(Of ToolStripItem))
         Next
         Items.First(Function(i) i.Text = Caption AndAlso i.Enabled).PerformClick()
         Application.DoEvents()
@@ -56,13 +63,13 @@ Public Class UctoTests
         Next
     End Function
 
-    ''' <summary>Runs Action, which opens the journal entry dialog modally; Fill gets the open dialog.</summary>
-    Private Shared Sub WithDialog(Action As Action, Fill As Action(Of Core.EditorZaznamu))
+    ''' <summary>Runs Action, which opens a dialog (the journal entry dialog ...) modally; Fill gets the open dialog.</summary>
+    Private Shared Sub WithDialog(Of T As Form)(Action As Action, Fill As Action(Of T))
         Dim Done As Boolean = False
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
                                       If Done Then Return
-                                      Dim Dlg = Application.OpenForms.OfType(Of Core.EditorZaznamu).LastOrDefault()
+                                      Dim Dlg = Application.OpenForms.OfType(Of T).LastOrDefault()
                                       If Dlg Is Nothing OrElse Not Dlg.Visible Then Return
                                       Done = True
                                       Fill(Dlg)
@@ -106,6 +113,38 @@ Public Class UctoTests
         End Using
         Assert.True(Answered)
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action, which opens a transfer dialog T modally; Fill sets it up, its start button (a label) is
+    ''' clicked, the message "Převod je dokončen." is confirmed and the dialog closed.
+    ''' </summary>
+    Private Shared Sub Prevod(Of T As Form)(Action As Action, Fill As Action(Of T))
+        Dim Stav As Integer = 0, Zprava As String = ""
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      Dim Dlg = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                      If Dlg Is Nothing Then Return
+                                      Dim Box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name.Contains("MessageBox"))
+                                      If Stav = 0 Then
+                                          Stav = 1
+                                          Fill(Dlg)
+                                          GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(Dlg, "btnSpustit"), {EventArgs.Empty})
+                                      ElseIf Stav = 1 AndAlso Box IsNot Nothing Then
+                                          Stav = 2
+                                          Zprava = CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(Box))
+                                          Box.Controls.OfType(Of Button).First().PerformClick()
+                                      ElseIf Stav = 2 AndAlso Box Is Nothing Then
+                                          Stav = 3
+                                          Dlg.Close()
+                                      End If
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+        Assert.Equal(3, Stav)
+        Assert.Equal("Převod je dokončen.", Zprava)
     End Sub
 
     Private Shared Function Rows(Grd As UltraGrid) As List(Of UltraGridRow)
@@ -325,5 +364,229 @@ Public Class UctoTests
             Assert.Equal(1500D, CDec(Ucty("604901").Cells("ObratRokDL").Value))
             Assert.Equal("Tržby test", Ucty("604901").Cells("NazevUctu").Value & "")
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_VYKAZY_ABalanceSheetCompiledForAYearSumsTheAccountsBalancesByLine()
+        Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('221901', N'Banka test', 1); SELECT SCOPE_IDENTITY()")))
+        Dim Pohledavky = CInt(Value("INSERT INTO UCTO_SBL_Rozvaha (Nazev, Radek, JeSoucet) VALUES (N'Pohledávky test', 901, 0); SELECT SCOPE_IDENTITY()"))
+        Dim Banka = CInt(Value("INSERT INTO UCTO_SBL_Rozvaha (Nazev, Radek, JeSoucet) VALUES (N'Banka test', 902, 0); SELECT SCOPE_IDENTITY()"))
+        Dim Soucet = CInt(Value("INSERT INTO UCTO_SBL_Rozvaha (Nazev, Radek, JeSoucet, Vypocet_Alg) VALUES (N'Aktiva test', 903, 1, '" & Pohledavky & "+" & Banka & "'); SELECT SCOPE_IDENTITY()"))
+        Dim Vykaz As Integer = -1
+        Try
+            Value("UPDATE UCTO_Predkontace SET IDRadek_Rozvaha=@ID WHERE Cislo='311901'", Pohledavky)
+            Value("UPDATE UCTO_Predkontace SET IDRadek_Rozvaha=@ID WHERE Cislo='221901'", Banka)
+            ' An invoice of 1000, 400 of it paid to the bank; the entry of the year before is left out.
+            Value("INSERT INTO UCTO_Denik (Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka) VALUES " &
+                  "('20250610', '311901', '604901', 1000, 1000), ('20250701', '221901', '311901', 400, 400), ('20241231', '311901', '604901', 50, 50)")
+            Using F = Open(New FrmVykazy)
+                Dim Seznam = Find(Of Vykaz_Rozvaha_Seznam)(F, "Vykaz_Rozvaha_Seznam1")
+                WithDialog(Of Add_Rozvaha)(Sub() ClickTool(Seznam, "Nová"),
+                                           Sub(Dlg)
+                                               Find(Of Ixleza.Controls.IStandardOption)(Dlg, "OptRok").Checked = True
+                                               Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboRok").Value = 2025
+                                               Find(Of Ixleza.Controls.IStandardButton)(Dlg, "BtnOK").PerformClick()
+                                           End Sub)
+                Vykaz = CInt(Value("SELECT max(ID) FROM UCTO_VYKAZ_Rozvaha"))
+                Rows(Find(Of UltraGrid)(Seznam, "Grd")).Single(Function(x) CInt(x.Cells("ID").Value) = Vykaz).Selected = True
+                Application.DoEvents()
+                Dim Radky = Rows(Find(Of UltraGrid)(Find(Of Vykaz_Rozvaha)(F, "Vykaz_Rozvaha1"), "Grd")).ToDictionary(Function(x) x.Cells("Nazev").Value & "")
+                Assert.Equal(600D, CDec(Radky("Pohledávky test").Cells("Hodnota_Sledovana").Value))
+                Assert.Equal(400D, CDec(Radky("Banka test").Cells("Hodnota_Sledovana").Value))
+                Assert.Equal(1000D, CDec(Radky("Aktiva test").Cells("Hodnota_Sledovana").Value))
+            End Using
+        Finally
+            Value("DELETE FROM UCTO_VYKAZ_Rozvaha_Polozky WHERE ID_Rozvaha=@ID; DELETE FROM UCTO_VYKAZ_Rozvaha WHERE ID=@ID", Vykaz)
+            Value("DELETE FROM UCTO_SBL_Rozvaha WHERE Radek IN (901, 902, 903)")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub KONTROLNI_HLASENI_ANewStatementSortsTheMonthsIssuedInvoicesIntoSectionsA4AndA5()
+        Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC, Stat) VALUES (N'Odběratel KH test', 'CZ11223344', 5); SELECT SCOPE_IDENTITY()"))
+        Dim Doklady As New List(Of Integer)
+        Dim Hlaseni As Integer = -1
+        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            ' An invoice over 10 000 with VAT goes to A4, one under it to A5.
+            For Each Castka In {20000, 1000}
+                Dim ID = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, Datum_ZdanPlneni, ID_Kontakt, ID_TypDokladu, ID_DruhDokladu) VALUES ('FV-KH-" & Castka & "', getdate(), getdate(), @ID, 2, 1); SELECT SCOPE_IDENTITY()", Partner))
+                Value("INSERT INTO DOKLADY_DPH (ID_Doklad, Sazba, Zaklad, Dan, SDani) VALUES (@ID, 21, " & Castka & ", " & Castka * 21 / 100 & ", " & Castka * 121 / 100 & ")", ID)
+                Doklady.Add(ID)
+            Next
+            ' The month's bounds are text that the Czech system reads as dates.
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+            Using F = Open(New frmKontrolniHlaseni)
+                ' No manual totals of section C: the editors stand at 0 (the stand-in's editor starts empty).
+                For Each Pole In {"ZS", "SS"}
+                    Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmZaklady_Dane_A4_A5_" & Pole & "Rucni").Value = 0
+                    Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmZaklady_Dane_B2_B3_" & Pole & "Rucni").Value = 0
+                Next
+                WithDialog(Of frmNove)(Sub() ClickTool(Find(Of ctlHlavni)(F, "CtlHlavni"), "Nová"),
+                                       Sub(Dlg)
+                                           Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cboRok").Value = Now.Year
+                                           Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboMesic").Value = Now.Month
+                                           Find(Of Ixleza.Controls.IStandardButton)(Dlg, "BtnOK").PerformClick()
+                                       End Sub)
+                Hlaseni = F.IDKh
+            End Using
+            Assert.Equal(Now.Month, CInt(Value("SELECT Mesic FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)))
+            Assert.Equal("4", Value("SELECT convert(varchar(10), ID_Sekce) FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=" & Hlaseni & " AND ID_Dokladu=@ID", Doklady(0)))
+            Assert.Equal("5", Value("SELECT convert(varchar(10), ID_Sekce) FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=" & Hlaseni & " AND ID_Dokladu=@ID", Doklady(1)))
+            ' Section C: the bases of A4 and A5 at the standard rate.
+            Assert.Equal(21000D, CDec(Value("SELECT Zaklady_Dane_A4_A5_ZS FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Sekce=9 AND ID_Kontrolni_Hlaseni=@ID", Hlaseni)))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Kultura
+            Value("DELETE FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=@ID; DELETE FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)
+            For Each ID In Doklady
+                Value("DELETE FROM DOKLADY_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", ID)
+            Next
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Opens the VAT report Sestava (DPH_Sestavy: 1 tax return, 2 summary report, 3 tax documents) from
+    ''' DPH_PREHLED_PLNENI's print tool; Fill chooses September 2025 on its print dialog and previews it, with a
+    ''' report of print group Skupina in place. Returns the compiled report's ID in Tabulka.
+    ''' </summary>
+    Private Shared Function SestavaDPH(Of T As Form)(Sestava As Integer, Skupina As Integer, Tabulka As String, Fill As Action(Of T)) As Integer
+        Dim Report As Integer
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("INSERT INTO PRINT_Report (ID_Skupina, Nazev, Report) VALUES (@S, N'DPH', @R); SELECT SCOPE_IDENTITY()", cn)
+            cm.Parameters.AddWithValue("@S", Skupina)
+            cm.Parameters.AddWithValue("@R", Text.Encoding.UTF8.GetBytes("<Report Title=""DPH""><Table Name=""" & Tabulka & """ /></Report>"))
+            Report = CInt(cm.ExecuteScalar())
+        End Using
+        Try
+            Using F = Open(New FrmPrehledPlneniDPH)
+                ClickTool(Find(Of DenikDPH)(F, "DenikDPH1"), "Tisk")
+                Dim Sestavy = Find(Of DPH_Sestavy)(Application.OpenForms.OfType(Of Tisk_DPH_Volba).Last(), "DpH_Sestavy1")
+                Find(Of UltraGrid)(Sestavy, "Grd").Selected.Rows.Clear()
+                Rows(Find(Of UltraGrid)(Sestavy, "Grd")).Single(Function(x) CInt(x.Cells("ID").Value) = Sestava).Selected = True
+                Application.DoEvents()
+                Sestavy.Run()
+                Fill(Application.OpenForms.OfType(Of T).Last())
+                Application.DoEvents()
+            End Using
+            For Each Okno In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
+                Okno.Close()
+            Next
+            Return CInt(Value("SELECT max(ID) FROM " & Tabulka))
+        Finally
+            Value("DELETE FROM PRINT_Report WHERE ID=@ID", Report)
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub DPH_PREHLED_PLNENI_TheTaxReturnPrintedForAMonthSumsItsVatEntriesByLine()
+        Dim Vykaz As Integer = -1
+        Try
+            Value("INSERT INTO UCTO_DPH (Datum, Zaklad, Dan, ID_Radek) VALUES ('20250910', 1000, 210, 1), ('20250920', 500, 105, 1), ('20250915', 200, 24, 2), ('20251001', 9000, 1890, 1)")
+            Vykaz = SestavaDPH(Of Tisk_DPH_DanovePriznani)(1, 72, "UCTO_DPH_VYKAZ_DanovePriznani",
+                                                          Sub(Tisk)
+                                                              Find(Of Ixleza.Controls.IStandardOption)(Tisk, "OptMesic").Checked = True
+                                                              Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboRok_Mesic").Value = 2025
+                                                              Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboMesic").Value = 9
+                                                              Find(Of Ixleza.Controls.IStandardButton)(Tisk, "BtnNahled").PerformClick()
+                                                          End Sub)
+            For Each Radek In {"1|1500.00|315.00", "2|200.00|24.00"}
+                Assert.Equal(Radek, Value("SELECT convert(varchar(10), ID_Radek) + '|' + convert(varchar(20), Zaklad) + '|' + convert(varchar(20), Dan) FROM UCTO_DPH_VYKAZ_DanovePriznani_Polozky WHERE ID_Vykaz=@ID AND ID_Radek=" & Radek.Split("|"c)(0), Vykaz))
+            Next
+            Assert.Equal(9, CInt(Value("SELECT Obdobi_Mesic FROM UCTO_DPH_VYKAZ_DanovePriznani WHERE ID=@ID", Vykaz)))
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID_Doklad IS NULL AND Datum >= '20250901' AND Datum < '20251101'")
+            Value("DELETE FROM UCTO_DPH_VYKAZ_DanovePriznani_Polozky WHERE ID_Vykaz=@ID; DELETE FROM UCTO_DPH_VYKAZ_DanovePriznani WHERE ID=@ID", Vykaz)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DPH_PREHLED_PLNENI_TheSummaryReportSumsTheSuppliesToEachEuPartnerByKind()
+        Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC, Stat) VALUES (N'Odběratel SK test', 'SK 2020123456', 6); SELECT SCOPE_IDENTITY()"))
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, ID_Kontakt) VALUES ('FV-SH-1', '20250910', @ID); SELECT SCOPE_IDENTITY()", Partner))
+        Dim Vykaz As Integer = -1
+        Try
+            ' Goods (line 20) in two entries and services (line 21); a domestic supply (line 1) is left out.
+            Value("INSERT INTO UCTO_DPH (ID_Doklad, Datum, Zaklad, Dan, ID_Radek) VALUES (@ID, '20250910', 3000, 0, 20), (@ID, '20250911', 2000, 0, 20), (@ID, '20250912', 700, 0, 21), (@ID, '20250912', 100, 21, 1)", Doklad)
+            Vykaz = SestavaDPH(Of Tisk_DPH_SouhrnneHlaseni)(2, 71, "UCTO_DPH_VYKAZ_SouhrnneHlaseni",
+                                                           Sub(Tisk)
+                                                               Find(Of Ixleza.Controls.IStandardOption)(Tisk, "optMesic").Checked = True
+                                                               Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboRok").Value = 2025
+                                                               Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "cboMesic").Value = 9
+                                                               ' The preview button is a label; the user's click raises its Click.
+                                                               GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(Tisk, "btnPreview"), {EventArgs.Empty})
+                                                           End Sub)
+            Assert.Equal("SK2020123456|0|5000.00;SK2020123456|3|700.00", Value("SELECT DIC + '|' + convert(varchar(10), Kod_Plneni) + '|' + convert(varchar(20), Castka) FROM UCTO_DPH_VYKAZ_SouhrnneHlaseni_Polozky WHERE ID_Vykaz=@ID AND Kod_Plneni=0", Vykaz) & ";" &
+                         Value("SELECT DIC + '|' + convert(varchar(10), Kod_Plneni) + '|' + convert(varchar(20), Castka) FROM UCTO_DPH_VYKAZ_SouhrnneHlaseni_Polozky WHERE ID_Vykaz=@ID AND Kod_Plneni=3", Vykaz))
+            Assert.Equal(2, CInt(Value("SELECT count(*) FROM UCTO_DPH_VYKAZ_SouhrnneHlaseni_Polozky WHERE ID_Vykaz=@ID", Vykaz)))
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+            Value("DELETE FROM UCTO_DPH_VYKAZ_SouhrnneHlaseni_Polozky WHERE ID_Vykaz=@ID; DELETE FROM UCTO_DPH_VYKAZ_SouhrnneHlaseni WHERE ID=@ID", Vykaz)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DPH_PREHLED_PLNENI_TheTaxDocumentsListEachDocumentWithItsBaseAndTax()
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum) VALUES ('FV-DD-1', '20250910'); SELECT SCOPE_IDENTITY()"))
+        Dim Vykaz As Integer = -1
+        Try
+            Value("INSERT INTO UCTO_DPH (ID_Doklad, Datum, Zaklad, Dan, ID_Radek) VALUES (@ID, '20250910', 1000, 210, 1), (@ID, '20250910', 200, 24, 2)", Doklad)
+            Vykaz = SestavaDPH(Of Tisk_DPH_DanoveDoklady)(3, 73, "UCTO_DPH_VYKAZ_DanoveDoklady",
+                                                         Sub(Tisk)
+                                                             Find(Of Ixleza.Controls.IStandardOption)(Tisk, "OptMesic").Checked = True
+                                                             Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboRok_Mesic").Value = 2025
+                                                             Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboMesic").Value = 9
+                                                             Find(Of Ixleza.Controls.IStandardButton)(Tisk, "BtnNahled").PerformClick()
+                                                         End Sub)
+            Assert.Equal("FV-DD-1|1200.00|234.00", Value("SELECT Cislo_Dokladu + '|' + convert(varchar(20), Zaklad) + '|' + convert(varchar(20), Dan) FROM UCTO_DPH_VYKAZ_DanoveDoklady_Polozky WHERE ID_Vykaz=" & Vykaz & " AND ID_Doklad=@ID", Doklad))
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+            Value("DELETE FROM UCTO_DPH_VYKAZ_DanoveDoklady_Polozky WHERE ID_Vykaz=@ID; DELETE FROM UCTO_DPH_VYKAZ_DanoveDoklady WHERE ID=@ID", Vykaz)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_HLAVNIKNIHA_TheBalanceTransferClosesLastYearsAccountsAndOpensThisYears()
+        Dim Rok = Now.Year - 1
+        Try
+            ' Last year's invoice of 1000: the receivable is closed to 702 and opened again against 701,
+            ' the revenue closed to 710.
+            Value("INSERT INTO UCTO_Denik (Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka) VALUES ('" & Rok & "0610', '311901', '604901', 1000, 1000)")
+            Using F = Open(New FrmHlavniUcetniKniha)
+                Prevod(Of frmPrevodZustatku)(Sub() ClickTool(F, "Převod zůstatků"), Sub(Dlg) Return)
+            End Using
+            Assert.Equal("702000|311901|1000.00", Value("SELECT UCT_MD_Raw + '|' + UCT_DL_Raw + '|' + convert(varchar(20), UCT_MD_Castka) FROM UCTO_Denik WHERE ID_TypOperace=2 AND UCT_DL_Raw='311901' AND Datum='" & Rok & "1231'"))
+            Assert.Equal("604901|710000|1000.00", Value("SELECT UCT_MD_Raw + '|' + UCT_DL_Raw + '|' + convert(varchar(20), UCT_MD_Castka) FROM UCTO_Denik WHERE ID_TypOperace=1 AND UCT_MD_Raw='604901' AND Datum='" & Rok & "1231'"))
+            Assert.Equal("311901|701000|1000.00", Value("SELECT UCT_MD_Raw + '|' + UCT_DL_Raw + '|' + convert(varchar(20), UCT_MD_Castka) FROM UCTO_Denik WHERE ID_TypOperace=3 AND UCT_MD_Raw='311901' AND Datum='" & (Rok + 1) & "0101'"))
+            ' Revenue accounts are not opened again.
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM UCTO_Denik WHERE ID_TypOperace=3 AND '604901' IN (UCT_MD_Raw, UCT_DL_Raw)")))
+        Finally
+            Value("DELETE FROM UCTO_Denik WHERE ID_TypOperace IN (1, 2, 3, 4, 5)")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_HLAVNIKNIHA_TheAccountSwapMovesTheYearsEntriesToTheNewAccount()
+        Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('602901', N'Služby test', 4); SELECT SCOPE_IDENTITY()")))
+        Try
+            ' This year's entry moves to 602901 on its credit side; last year's stays.
+            Value("INSERT INTO UCTO_Denik (Datum, UCT_MD, UCT_MD_Raw, UCT_DL, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka, Text) VALUES " &
+                  "(getdate(), '000-000-311901-000', '311901', '000-000-604901-000', '604901', 300, 300, N'Letos'), " &
+                  "(dateadd(year, -1, getdate()), '000-000-311901-000', '311901', '000-000-604901-000', '604901', 300, 300, N'Loni')")
+            Using F = Open(New FrmHlavniUcetniKniha)
+                Prevod(Of frmZamenaUctu)(Sub() ClickTool(F, "Záměna účtů"),
+                                         Sub(Dlg)
+                                             Find(Of Ixleza.Controls.ITextEditor)(Dlg, "txtUcetPuvodni").Text = "604901"
+                                             Find(Of Ixleza.Controls.ITextEditor)(Dlg, "txtUcetNovy").Text = "602901"
+                                             Find(Of Ixleza.Controls.IStandardCheckBox)(Dlg, "chkPrevodUctuMD").Checked = False
+                                             Find(Of Ixleza.Controls.IStandardCheckBox)(Dlg, "chkPrevodUctuDL").Checked = True
+                                         End Sub)
+            End Using
+            Assert.Equal("602901|000-000-602901-000", Value("SELECT UCT_DL_Raw + '|' + UCT_DL FROM UCTO_Denik WHERE Text=N'Letos' AND UCT_MD_Raw='311901'"))
+            Assert.Equal("604901", Value("SELECT UCT_DL_Raw FROM UCTO_Denik WHERE Text=N'Loni' AND UCT_MD_Raw='311901'"))
+        Finally
+            Value("DELETE FROM UCTO_Denik WHERE UCT_DL_Raw='602901'")
+        End Try
     End Sub
 End Class
