@@ -631,7 +631,7 @@ Partial Public Class PCL
             ' day. Credentials come from the fiks and nr_kontrahenta_motonet attributes of the
             ' branch's online configuration. A missing attribute or node leaves the value empty.
             ' Any exception is logged, sets HasError and returns an empty FAILED response.
-            Dim MotoResult As Core.wsMotoprofil.WSMotoKlientSoapClient = Nothing
+            Dim MotoResult As Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoapClient = Nothing
 
             Try
                 iProtocol &= "Příprava spojení s webovou službou" & vbNewLine
@@ -655,7 +655,7 @@ Partial Public Class PCL
 
                 Dim IDmena As Integer = Core.NETCore.Partneri.Partner.IDCurrency(Me.iIDPartner)
 
-                MotoResult = New Core.wsMotoprofil.WSMotoKlientSoapClient
+                MotoResult = New Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoapClient
 
                 ' Replaces the process-wide ServicePointManager callback, so it applies to every
                 ' later HTTPS request in the process, not only to this client.
@@ -1402,7 +1402,7 @@ Partial Public Class PCL
         ''' převod s ystému MOTOPROFIL
         ''' </summary>
         Public Function GetInvoices_MOTOPROFIL(ByVal IDStredisko As Integer) As InterfaceDefinition.ClassesWS.wsExportInvoicesResponse
-            Dim MotoResult As Core.wsMotoprofil.WSMotoKlientSoapClient = Nothing
+            Dim MotoResult As Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoapClient = Nothing
 
             Try
                 iProtocol &= "Příprava spojení s webovou službou" & vbNewLine
@@ -1433,7 +1433,7 @@ Partial Public Class PCL
 
                 Dim IDmena As Integer = Core.NETCore.Partneri.Partner.IDCurrency(Me.iIDPartner)
 
-                MotoResult = New Core.wsMotoprofil.WSMotoKlientSoapClient
+                MotoResult = New Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoapClient
 
                 ' Replaces the process-wide certificate callback, as in the delivery-note fetcher.
                 Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications

@@ -314,7 +314,7 @@ Public Class ImportDokladyACI
             For Each item In invoicesFromWeb
                 ' This flag is fixed when the list is loaded and only drives the initial
                 ' checkboxes and greying.
-                If Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.Faktury, iIDPartner, item.CisloFaktury) Then
+                If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktury, iIDPartner, item.CisloFaktury) Then
                     item.Exist = True
                 Else
                     item.Exist = False
@@ -415,21 +415,21 @@ Public Class ImportDokladyACI
         txtResult.Text = ""
 
         Dim inv As WebRespInvoice
-        Dim DruhDokladu As Doklady.Vydane.Enums.Druhy
+        Dim DruhDokladu As Core.NETCore.Doklady.Vydane.Enums.Druhy
 
         For Each inv In Me.invoicesFromWeb
 
             If SelectedRecords.Contains(inv.CisloFaktury) Then
 
-                DruhDokladu = Doklady.Vydane.Enums.Druhy.Faktury
+                DruhDokladu = Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktury
 
                 ' A positive total makes an invoice. A zero or negative total makes a credit note.
                 ' The decimal point is turned into a comma before CDbl, which parses with the
                 ' current culture.
                 If CDbl(Replace(inv.CenaCelkem, ".", ",")) > 0 Then
-                    DruhDokladu = Doklady.Vydane.Enums.Druhy.Faktury
+                    DruhDokladu = Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktury
                 Else
-                    DruhDokladu = Doklady.Vydane.Enums.Druhy.DobropisVydanyDobropis
+                    DruhDokladu = Core.NETCore.Doklady.Vydane.Enums.Druhy.DobropisVydanyDobropis
                 End If
 
                 txtResult.AppendText("Import dokladu : " & inv.CisloFaktury & vbNewLine)
@@ -437,7 +437,7 @@ Public Class ImportDokladyACI
 
                     ' Existence is checked again here, so a document recorded after the list was
                     ' loaded is not created twice.
-                    If Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.Faktury, iIDPartner, inv.CisloFaktury) = False Then
+                    If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktury, iIDPartner, inv.CisloFaktury) = False Then
 
                         txtResult.AppendText("Nalezena vazba na dodavatele : " & Partner.Nazev(iIDPartner) & vbNewLine)
 
@@ -452,7 +452,7 @@ Public Class ImportDokladyACI
 
                         Dim PoKurzu As Boolean = IIf(WorldRegions.Region.Region(Partner.Country(iIDPartner).IDCountry).IDRegion <> 1, True, False)
 
-                        iIDNewDoc = Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo,
+                        iIDNewDoc = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo,
                                                                        DruhDokladu,
                                                                        iIDPartner,
                                                                        Partner.IDProstrednik(iIDPartner),
@@ -522,9 +522,9 @@ Public Class ImportDokladyACI
                                 ' Quantities are converted from packages to units through the
                                 ' cross-reference. For example, 3 packages with UnitPerPackage 10
                                 ' at 105 give 30 units at 10.5 each.
-                                Doklady.Prijate.Doklad.CreateItem(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo,
+                                Core.NETCore.Doklady.Prijate.Doklad.CreateItem(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo,
                                                               iIDNewDoc,
-                                                              Doklady.Prijate.Enums.TypZobrazeniPolozek.Jednoduche,
+                                                              Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Jednoduche,
                                                               ChkBezDPH.Checked,
                                                               Me.nm_Kurz.Value,
                                                               zcQty * Mapovani.UnitPerPackage,
@@ -546,7 +546,7 @@ Public Class ImportDokladyACI
                             txtResult.AppendText("--------------------------------------------------------------------------------------------------------------------------------" & vbNewLine)
 
                             ' prepocet castek
-                            Doklady.Prijate.Doklad.PrepocetCastek(iIDNewDoc)
+                            Core.NETCore.Doklady.Prijate.Doklad.PrepocetCastek(iIDNewDoc)
                             iIDs.Add(iIDNewDoc)
 
                         Else

@@ -366,7 +366,7 @@ Public Class ImportDokladyGALLENEX
 
     Private Function GetExist(ByVal invoice As wsGallenex2.doklad2) As Boolean
         ' A number counts as existing if either a FAV or a DOB with it exists for this partner.
-        If Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.FAV, iIDPartner, invoice.cislo) Or Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.DOB, iIDPartner, invoice.cislo) Then
+        If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.FAV, iIDPartner, invoice.cislo) Or Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.DOB, iIDPartner, invoice.cislo) Then
             Return True
         End If
         Return False
@@ -382,17 +382,17 @@ Public Class ImportDokladyGALLENEX
         txtResult.Text = ""
         For Each item As WebRespInvoice In invoicesFromWeb
             If Not SelectedRecords.Contains(item.CisloFaktury) Then Continue For
-            Dim Typ As Doklady.Vydane.Enums.Druhy = Doklady.Vydane.Enums.Druhy.FAV
+            Dim Typ As Core.NETCore.Doklady.Vydane.Enums.Druhy = Core.NETCore.Doklady.Vydane.Enums.Druhy.FAV
             ' A positive total gives FAV; zero or negative gives DOB. The existence test below
             ' checks only that one type, while GetExist checks both.
             If item.CenaCelkem > 0 Then
-                Typ = Doklady.Vydane.Enums.Druhy.FAV
+                Typ = Core.NETCore.Doklady.Vydane.Enums.Druhy.FAV
             Else
-                Typ = Doklady.Vydane.Enums.Druhy.DOB
+                Typ = Core.NETCore.Doklady.Vydane.Enums.Druhy.DOB
             End If
             txtResult.AppendText("Import dokladu : " & item.CisloFaktury & vbNewLine)
             If iIDPartner > -1 Then
-                If Not Doklady.Prijate.Doklad.Exist(Typ, iIDPartner, item.CisloFaktury) Then
+                If Not Core.NETCore.Doklady.Prijate.Doklad.Exist(Typ, iIDPartner, item.CisloFaktury) Then
                     txtResult.AppendText("Nalezena vazba na dodavatele : " & Core.NETCore.Partneri.Partner.Nazev(iIDPartner) & vbNewLine)
                     Dim IDDomaciMena, IDMena As Integer
                     IDDomaciMena = Core.NETCore.WorldRegions.Currency.Currency.ID
@@ -402,7 +402,7 @@ Public Class ImportDokladyGALLENEX
                     ' True when the region of the partner's country is not 1. Nacist reads the
                     ' partner's region directly for the similar ChkBezDPH rule.
                     Dim VAT As Boolean = IIf(Core.NETCore.WorldRegions.Region.Region(Partneri.Partner.Country(iIDPartner).IDCountry).IDRegion <> 1, True, False)
-                    IDVystavene = Doklady.Prijate.Doklad.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo, Typ, iIDPartner, Partneri.Partner.IDProstrednik(iIDPartner), CboStredisko.SelectedItem.DataValue, item.CisloFaktury, item.Datum, Now, Now, Now, VAT, ChkBezDPH.Checked, False, Now.Year, Now.Month, IDMena, CDbl(nm_Kurz.Value), CDbl(nm_KurzDPH.Value))
+                    IDVystavene = Core.NETCore.Doklady.Prijate.Doklad.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo, Typ, iIDPartner, Partneri.Partner.IDProstrednik(iIDPartner), CboStredisko.SelectedItem.DataValue, item.CisloFaktury, item.Datum, Now, Now, Now, VAT, ChkBezDPH.Checked, False, Now.Year, Now.Month, IDMena, CDbl(nm_Kurz.Value), CDbl(nm_KurzDPH.Value))
                     ' Create signals failure with -1. Items, recalculation and the IDs entry
                     ' happen only for a created document.
                     If IDVystavene > -1 Then
@@ -460,13 +460,13 @@ Public Class ImportDokladyGALLENEX
                             ' Quantity is multiplied and both prices divided by UnitPerPackage, so
                             ' the line total is unchanged. Example: 2 packs at 50 with 10 per pack
                             ' become 20 units at 5.
-                            Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDVystavene, Doklady.Prijate.Enums.TypZobrazeniPolozek.jen_x, ChkBezDPH.Checked, CDbl(nm_Kurz.Value), FValue * itemMinicross.UnitPerPackage, Skupina, poz.StiCode, poz.StiName, "", ZValue / itemMinicross.UnitPerPackage, BValue / itemMinicross.UnitPerPackage, 0, 0, 0, "", True)
+                            Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDVystavene, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.jen_x, ChkBezDPH.Checked, CDbl(nm_Kurz.Value), FValue * itemMinicross.UnitPerPackage, Skupina, poz.StiCode, poz.StiName, "", ZValue / itemMinicross.UnitPerPackage, BValue / itemMinicross.UnitPerPackage, 0, 0, 0, "", True)
                             li += 1
                         Next
                         txtResult.AppendText("--------------------------------------------------------------------------------------------------------------------------------" & vbNewLine)
                         ' Totals are recalculated once, after all items exist, and only then is
                         ' the ID published through IDs.
-                        Doklady.Prijate.Doklad.PrepocetCastek(IDVystavene)
+                        Core.NETCore.Doklady.Prijate.Doklad.PrepocetCastek(IDVystavene)
                         iIDs.Add(IDVystavene)
                     Else
                         txtResult.AppendText("Nepodařilo se vytvořit nový doklad v systému!" & vbNewLine)

@@ -189,7 +189,7 @@ Public Class ImportDokladyGeParts
             endpoint = New System.ServiceModel.EndpointAddress(webServiceAdress)
         End If
 
-        GePartsWS = New wsGeParts.WSMotoKlientSoapClient(getBindig, endpoint)
+        GePartsWS = New Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoapClient(getBindig, endpoint)
         datumOd = dtDateFrom.Value
         datumDo = dtDateTo.Value
 
@@ -235,7 +235,7 @@ Public Class ImportDokladyGeParts
         For Each invoice As WebRespInvoice In invoicesFromWeb
             ' An invoice counts as existing when this partner already has a received delivery note
             ' with the same number. Such invoices start unchecked and greyed out.
-            If Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.DodaciList, iIDPartner, invoice.CisloFaktury) Then
+            If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.DodaciList, iIDPartner, invoice.CisloFaktury) Then
                 invoice.Exist = True
             Else
                 invoice.Exist = False
@@ -504,7 +504,7 @@ Public Class ImportDokladyGeParts
 
                     ' Existence is checked again here, so invoices checked through the toolbar
                     ' despite existing are skipped with a message.
-                    If Not Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.DodaciList, iIDPartner, Invoice.CisloFaktury) Then
+                    If Not Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.DodaciList, iIDPartner, Invoice.CisloFaktury) Then
 
                         txtResult.AppendText("Nalezena vazba na dodavatele : " & NETCore.Partneri.Partner.Nazev(iIDPartner) & vbNewLine)
 
@@ -523,7 +523,7 @@ Public Class ImportDokladyGeParts
                         ' and that value is passed on as it stands. The document date is the
                         ' queried day.
                         iIDDodaciList = NETCore.Doklady.Prijate.Doklad.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo, _
-                                                                              Doklady.Vydane.Enums.Druhy.DodaciList, _
+                                                                              Core.NETCore.Doklady.Vydane.Enums.Druhy.DodaciList, _
                                                                               iIDPartner, _
                                                                               NETCore.Partneri.Partner.IDProstrednik(iIDPartner), _
                                                                               CboStredisko.SelectedItem.DataValue, _
@@ -687,10 +687,10 @@ Public Class ImportDokladyGeParts
     ''' <summary>
     ''' Replaced from the date editors on every fetch.
     ''' </summary>
-    Dim datumOd As DateTime = #10/3/2012#
-    Dim datumDo As DateTime = #10/9/2012#
+    Dim datumOd As Date = #10/3/2012#
+    Dim datumDo As Date = #10/9/2012#
     Dim ImportDone As Boolean = False
-    Dim GePartsWS As wsGeParts.WSMotoKlientSoapClient
+    Dim GePartsWS As Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoapClient
     ''' <summary>
     ''' One invoice as read from the service. The total stays as the service's text and is converted
     ''' only for display.
@@ -698,7 +698,7 @@ Public Class ImportDokladyGeParts
     Public Class WebRespInvoice
         Public Property CisloFaktury() As String
         Public Property CenaCelkem() As String
-        Public Property Datum() As DateTime
+        Public Property Datum() As Date
         Public Property Exist() As Boolean
         Public Property Items() As List(Of WebRespInvoiceItem)
 

@@ -2,7 +2,7 @@ Imports System.Xml
 Imports System.Net
 Imports System.Net.Security
 Imports System.Security.Cryptography.X509Certificates
-Imports Core.wsMotoprofil
+Imports Core.OnlineWSSupplier.Motoprofil
 Imports Core.NETCore
 Imports Core.NETCore.UI
 Imports Core.NETCore.Partneri
@@ -235,14 +235,14 @@ Public Class ImportDokladyMP
             ' The sign of the total picks the document kind: above zero is an invoice, zero or
             ' below is a credit note. Import uses the same rule.
             If Core.NETCore.Database.cSysnum(isnvoice.CenaCelkem) > 0 Then
-                If Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.Faktura_prijata, iIDPartner, isnvoice.CisloFaktury) = True Then
+                If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura_prijata, iIDPartner, isnvoice.CisloFaktury) = True Then
                     isnvoice.Exist = True
 
                 Else
                     isnvoice.Exist = False
                 End If
             Else
-                If Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.Prijata_dobropisovaci_faktura, iIDPartner, isnvoice.CisloFaktury) = True Then
+                If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.Prijata_dobropisovaci_faktura, iIDPartner, isnvoice.CisloFaktury) = True Then
                     isnvoice.Exist = True
 
                 Else
@@ -458,7 +458,7 @@ Public Class ImportDokladyMP
 
         Me.txtResult.Text = ""
 
-        Dim tmpIDDoklad As Doklady.Vydane.Enums.Druhy
+        Dim tmpIDDoklad As Core.NETCore.Doklady.Vydane.Enums.Druhy
         ' Documents are created in fetch order, not grid order.
         For Each Record As WebRespInvoice In invoicesFromWeb
 
@@ -466,9 +466,9 @@ Public Class ImportDokladyMP
 
 
                 If Core.NETCore.Database.cSysnum(Record.CenaCelkem) > 0 Then
-                    tmpIDDoklad = Doklady.Vydane.Enums.Druhy.Faktura_prijata
+                    tmpIDDoklad = Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura_prijata
                 Else
-                    tmpIDDoklad = Doklady.Vydane.Enums.Druhy.Prijata_dobropisovaci_faktura
+                    tmpIDDoklad = Core.NETCore.Doklady.Vydane.Enums.Druhy.Prijata_dobropisovaci_faktura
                 End If
 
                 Me.txtResult.AppendText("Import dokladu : " & Record.CisloFaktury & Chr(13) & Chr(10))
@@ -477,8 +477,8 @@ Public Class ImportDokladyMP
                     ' And binds tighter than Or: (positive and no invoice yet) or (negative and no
                     ' credit note yet). A zero total meets neither and is reported as already
                     ' existing.
-                    If (Core.NETCore.Database.cSysnum(Record.CenaCelkem) > 0 And Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.Faktura_prijata, iIDPartner, Record.CisloFaktury) = False _
-                    Or Core.NETCore.Database.cSysnum(Record.CenaCelkem) < 0 And Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.Prijata_dobropisovaci_faktura, iIDPartner, Record.CisloFaktury) = False) Then
+                    If (Core.NETCore.Database.cSysnum(Record.CenaCelkem) > 0 And Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura_prijata, iIDPartner, Record.CisloFaktury) = False _
+                    Or Core.NETCore.Database.cSysnum(Record.CenaCelkem) < 0 And Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.Prijata_dobropisovaci_faktura, iIDPartner, Record.CisloFaktury) = False) Then
                         Me.txtResult.AppendText("Nalezena vazba na dodavatele : " & Partner.Nazev(iIDPartner) & Chr(13) & Chr(10))
                         Dim iIDMena As Integer = Core.NETCore.WorldRegions.Currency.Currency.ID
                         ' A currency value of -1 keeps the default currency.

@@ -274,7 +274,7 @@ Public Class ImportEDI
                     iIDDodavatel = Partneri.UI.FindByICO(faktura.DistributorRegNo1)
             End Select
 
-            Dim TypDokladu As Doklady.Vydane.Enums.Druhy = NETCore.Doklady.Vydane.Enums.Druhy.FakturaVystavena
+            Dim TypDokladu As Core.NETCore.Doklady.Vydane.Enums.Druhy = NETCore.Doklady.Vydane.Enums.Druhy.FakturaVystavena
             If faktura.Value < 0 Then
                 TypDokladu = NETCore.Doklady.Vydane.Enums.Druhy.OpravnyDoklad
             Else
@@ -284,7 +284,7 @@ Public Class ImportEDI
             ' A supplier not found by ICO gives -1. The document is then not flagged as existing,
             ' stays ticked, and the import logs it as unmatched.
             If iIDDodavatel > -1 Then
-                bDocExist = Doklady.Prijate.Doklad.Exist(TypDokladu, iIDDodavatel, faktura.Number)
+                bDocExist = Core.NETCore.Doklady.Prijate.Doklad.Exist(TypDokladu, iIDDodavatel, faktura.Number)
             Else
                 bDocExist = False
             End If
@@ -296,7 +296,7 @@ Public Class ImportEDI
             ' Existing documents start unticked and are disabled in grd_InitializeRow.
             dr("Selected") = IIf(Not bDocExist, True, False)
             dr("CisloDokladu") = faktura.Number
-            dr("TypDokladu") = CType(faktura.DocTypeID, Doklady.Vydane.Enums.Druhy)
+            dr("TypDokladu") = CType(faktura.DocTypeID, Core.NETCore.Doklady.Vydane.Enums.Druhy)
             dr("Dodavatel") = faktura.DistributorName
             dr("Stredisko") = faktura.IDStredisko & "-" & faktura.Stredisko
             dr("Sklad") = faktura.IDSklad & "-" & faktura.Sklad
@@ -343,7 +343,7 @@ Public Class ImportEDI
             End Select
             Dim bDocExist As Boolean = False
             If iIDDodavatel > -1 Then
-                bDocExist = Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.DodaciList, iIDDodavatel, faktura.Number)
+                bDocExist = Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.DodaciList, iIDDodavatel, faktura.Number)
             Else
                 bDocExist = False
             End If
@@ -513,7 +513,7 @@ Public Class ImportEDI
                             Case DataSourceType.OfflineXML
                                 iIDDodavatel = Partneri.UI.FindByICO(FaveIvkeZEDI.DistributorRegNo1)
                         End Select
-                        Dim TypDokladu As Doklady.Vydane.Enums.Druhy = NETCore.Doklady.Vydane.Enums.Druhy.FakturaVystavena
+                        Dim TypDokladu As Core.NETCore.Doklady.Vydane.Enums.Druhy = NETCore.Doklady.Vydane.Enums.Druhy.FakturaVystavena
                         ' Only a strictly positive value yields FakturaVystavena here. A value of
                         ' exactly 0 is checked and created as OpravnyDoklad.
                         If FaveIvkeZEDI.Value > 0 Then
@@ -524,7 +524,7 @@ Public Class ImportEDI
 
                         txtResult.AppendText("Import dokladu : " & FaveIvkeZEDI.Number & " " & TypDokladu.ToString & Chr(13) & Chr(10))
                         If iIDDodavatel > -1 Then
-                            If Doklady.Prijate.Doklad.Exist(TypDokladu, iIDDodavatel, FaveIvkeZEDI.Number) = False Then
+                            If Core.NETCore.Doklady.Prijate.Doklad.Exist(TypDokladu, iIDDodavatel, FaveIvkeZEDI.Number) = False Then
 
                                 txtResult.AppendText("Nalezena vazba na dodavatele : " & Partneri.Partner.Nazev(iIDDodavatel) & Chr(13) & Chr(10))
                                 Dim iIDMena As Integer = NETCore.WorldRegions.Currency.Currency.ID
@@ -538,7 +538,7 @@ Public Class ImportEDI
 
                                 ' DateUZP fills both of the following date arguments as well as
                                 ' the period year and month. The buying rate is passed twice.
-                                iIDDoklad = Doklady.Prijate.Doklad.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo, TypDokladu, CInt(iIDDodavatel), Partneri.Partner.IDProstrednik(iIDDodavatel), CboStredisko.SelectedItem.DataValue, FaveIvkeZEDI.Number, FaveIvkeZEDI.DateCreated, FaveIvkeZEDI.DatePayment, FaveIvkeZEDI.DateUZP, FaveIvkeZEDI.DateUZP,
+                                iIDDoklad = Core.NETCore.Doklady.Prijate.Doklad.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo, TypDokladu, CInt(iIDDodavatel), Partneri.Partner.IDProstrednik(iIDDodavatel), CboStredisko.SelectedItem.DataValue, FaveIvkeZEDI.Number, FaveIvkeZEDI.DateCreated, FaveIvkeZEDI.DatePayment, FaveIvkeZEDI.DateUZP, FaveIvkeZEDI.DateUZP,
                                                         bZahranicniDodavatel, bPlatceDPH, False, FaveIvkeZEDI.DateUZP.Year, FaveIvkeZEDI.DateUZP.Month, iIDMenaDokladu, kurz.exRateBuy, kurz.exRateBuy)
 
                                 If iIDDoklad > -1 Then
@@ -630,11 +630,11 @@ Public Class ImportEDI
                                         ' is created directly, and 999 is skipped with no item and
                                         ' no log line. Any other type is first matched to an
                                         ' already stocked delivery note item.
-                                        Select Case CType(PolozkaDokladu.ItemTypeID, Doklady.Vydane.Enums.TypPolozky)
+                                        Select Case CType(PolozkaDokladu.ItemTypeID, Core.NETCore.Doklady.Vydane.Enums.TypPolozky)
                                             Case NETCore.Doklady.Vydane.Enums.TypPolozky.Polozka
                                                 ' Standardni Polozka
                                                 txtResult.AppendText("Import položky : " & Kod_Zbozi & IIf(iIDPolozkaDokladu = -1, " Položka nenalezena v převodníku MiniCROSS", "") & vbNewLine)
-                                                Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, iIDDoklad, bPlatceDPH, kurz.exRateBuy, Mnozstvi, Kod_Zbozi, PolozkaDokladu.Text, PolozkaDokladu.Mark, Cena, CenaCelkem)
+                                                Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, iIDDoklad, bPlatceDPH, kurz.exRateBuy, Mnozstvi, Kod_Zbozi, PolozkaDokladu.Text, PolozkaDokladu.Mark, Cena, CenaCelkem)
                                             Case 999
                                             Case Else
                                                 txtResult.AppendText("Import položky : " & Kod_Zbozi & IIf(iIDPolozkaDokladu = -1, " Položka nenalezena v převodníku MiniCROSS", "") & vbNewLine)
@@ -656,7 +656,7 @@ Public Class ImportEDI
                                                     ' These other item types are written as
                                                     ' Zbozi_Materialy, while delivery notes always use
                                                     ' Zbozi_Sklad.
-                                                    Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, iIDDoklad, Doklady.Prijate.Enums.TypZobrazeniPolozek.Zbozi_Materialy, bPlatceDPH, kurz.exRateBuy, Mnozstvi, iIDPolozkaDokladu, Kod_Zbozi, PolozkaDokladu.Text, PolozkaDokladu.Mark, Cena, CenaCelkem, 0, 0, 0, "", True)
+                                                    Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, iIDDoklad, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Zbozi_Materialy, bPlatceDPH, kurz.exRateBuy, Mnozstvi, iIDPolozkaDokladu, Kod_Zbozi, PolozkaDokladu.Text, PolozkaDokladu.Mark, Cena, CenaCelkem, 0, 0, 0, "", True)
                                                 End If
 
                                         End Select
@@ -704,7 +704,7 @@ Public Class ImportEDI
                         End Select
 
                         If iIDDodavatel > -1 Then
-                            If Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.DodaciList, iIDDodavatel, dodaciList.Number) = False Then
+                            If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.DodaciList, iIDDodavatel, dodaciList.Number) = False Then
 
                                 Dim iIDMena As Integer = NETCore.WorldRegions.Currency.Currency.ID
                                 Dim iIDMenaDokladu As Integer = NETCore.WorldRegions.Currency.GetCurrencyByISO(dodaciList.CurrencyOfPayment)
@@ -715,8 +715,8 @@ Public Class ImportEDI
                                 ' All four dates and the period come from DateCreated. The foreign
                                 ' flag is True only when the document currency differs from the
                                 ' home currency.
-                                iIDDoklad = Doklady.Prijate.Doklad.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo,
-                                                                                   Doklady.Vydane.Enums.Druhy.DodaciList, iIDDodavatel,
+                                iIDDoklad = Core.NETCore.Doklady.Prijate.Doklad.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo,
+                                                                                   Core.NETCore.Doklady.Vydane.Enums.Druhy.DodaciList, iIDDodavatel,
                                                                                    Partneri.Partner.IDProstrednik(iIDDodavatel),
                                                                                    CboStredisko.SelectedItem.DataValue, dodaciList.Number,
                                                                                    dodaciList.DateCreated, dodaciList.DateCreated,
@@ -783,7 +783,7 @@ Public Class ImportEDI
                                         End If
                                         ' Every delivery note item is written as Zbozi_Sklad,
                                         ' whatever its ItemTypeID.
-                                        Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, iIDDoklad, Doklady.Prijate.Enums.TypZobrazeniPolozek.Zbozi_Sklad, bPlatceDPH, kurz.exRateBuy, Mnozstvi, iIDPolozkaDokladu, Kod_Zbozi, PolozkaDokladu.Text, PolozkaDokladu.Mark, Cena, CenaCelkem, 0, 0, 0, "", True)
+                                        Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, iIDDoklad, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Zbozi_Sklad, bPlatceDPH, kurz.exRateBuy, Mnozstvi, iIDPolozkaDokladu, Kod_Zbozi, PolozkaDokladu.Text, PolozkaDokladu.Mark, Cena, CenaCelkem, 0, 0, 0, "", True)
                                         iPos += 1
                                     Next
                                     txtResult.AppendText("--------------------------------------------------------------------------------------------------------------------------------" & Chr(13) & Chr(10))

@@ -351,7 +351,7 @@ Public Class ImportPrijDodListyPolcar
                 ' The existence check runs again for the grid. Already-imported notes start ticked
                 ' and get Exist = 1, which grd_InitializeRow uses to grey them out. Import skips
                 ' them regardless.
-                If Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.Dodaci_list, iIDPartner, invoice.CisloFaktury) Then
+                If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.Dodaci_list, iIDPartner, invoice.CisloFaktury) Then
                     newRow("Selected") = True
                     newRow("Exist") = 1
                 Else
@@ -410,7 +410,7 @@ Public Class ImportPrijDodListyPolcar
     End Function
 
     Private Function GetExist(invoice As Core.wsPolcarEcarOrderService.ShippingNote) As Boolean
-        If Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.Dodaci_list, iIDPartner, invoice.ShippingNoteNumber) Then
+        If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.Dodaci_list, iIDPartner, invoice.ShippingNoteNumber) Then
             Return True
         Else
             Return False
@@ -461,7 +461,7 @@ Public Class ImportPrijDodListyPolcar
                 ' Without a partner, no document is created and each selected note only logs the
                 ' message below.
                 If iIDPartner > -1 Then
-                    If Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.Dodaci_list, iIDPartner, InvoiceWeb.CisloFaktury) = False Then
+                    If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.Dodaci_list, iIDPartner, InvoiceWeb.CisloFaktury) = False Then
                         txtResult.AppendText("Nalezena vazba na dodavatele : " & Partneri.Partner.Nazev(iIDPartner) & vbNewLine)
 
                         Dim iIDCurrency As Integer = WorldRegions.Currency.Currency.ID
@@ -476,7 +476,7 @@ Public Class ImportPrijDodListyPolcar
                         ' The document date comes from the note. The other dates and the
                         ' accounting year and month use the current time. The result is a new ID,
                         ' or -1 on failure.
-                        iID = Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Doklady.Vydane.Enums.Druhy.Dodaci_list, iIDPartner, Partneri.Partner.IDProstrednik(iIDPartner), CboStredisko.SelectedItem.DataValue, InvoiceWeb.CisloFaktury, InvoiceWeb.Datum, Now, Now, Now, vatDPH, ChkBezDPH.Checked, False, Now.Year, Now.Month, iCurr, CDbl(nm_Kurz.Value), CDbl(nm_KurzDPH.Value))
+                        iID = Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.Dodaci_list, iIDPartner, Partneri.Partner.IDProstrednik(iIDPartner), CboStredisko.SelectedItem.DataValue, InvoiceWeb.CisloFaktury, InvoiceWeb.Datum, Now, Now, Now, vatDPH, ChkBezDPH.Checked, False, Now.Year, Now.Month, iCurr, CDbl(nm_Kurz.Value), CDbl(nm_KurzDPH.Value))
 
                         If iID > -1 Then
                             'poznamka k dokladu

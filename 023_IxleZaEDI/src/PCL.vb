@@ -118,7 +118,7 @@ Partial Public Class PCL
     ''' InsertOrder4. Connection setup matches EDIOrderSend, and exceptions become a FAILED
     ''' response.
     ''' </summary>
-    Public Function EDIOrderSendSpecial(oReq As WSExchange.WSExchangeOrders.OrderRequest, IDSupplier As Integer, IDBranch As Integer, Type As DruhObjednavky, Description As String, SearchSimilar As Boolean, RemoveSpaces As Boolean, ExtIDTransport As Integer) As wsExchangeOrderRequestResponse3 Implements IEDI.EDIOrderSendSpecial
+    Public Function EDIOrderSendSpecial(oReq As InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest, IDSupplier As Integer, IDBranch As Integer, Type As DruhObjednavky, Description As String, SearchSimilar As Boolean, RemoveSpaces As Boolean, ExtIDTransport As Integer) As wsExchangeOrderRequestResponse3 Implements IEDI.EDIOrderSendSpecial
         Try
 
             Dim WS As IxleZa.EDI.Web2WS.Web2WSClient = Nothing

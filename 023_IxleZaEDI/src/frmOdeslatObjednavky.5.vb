@@ -211,7 +211,7 @@ Partial Public Class frmOdeslatObjednavky
 
                     ' The parameterless client constructor takes its endpoint from the application
                     ' configuration. EDILogin.URL is only written to the log here.
-                    Dim x As New Core.wsMotoprofil.WSMotoKlientSoapClient
+                    Dim x As New Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoapClient
                     Dim wTestOK As String = x.Test("")
                     ' An empty reply logs the failure text, but Cancel is not set and validation
                     ' still runs.

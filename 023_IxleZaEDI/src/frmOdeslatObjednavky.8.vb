@@ -377,7 +377,7 @@ Partial Public Class frmOdeslatObjednavky
     Private Function SendOrderToMotoProfil(ByVal orderRequest As WSExchange.WSExchangeOrders.OrderRequest) As ClassesWS.wsExchangeOrderRequestResponse
         Dim result As WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse
 
-        Dim client As Core.wsMotoprofil.WSMotoKlientSoapClient = New Core.wsMotoprofil.WSMotoKlientSoapClient
+        Dim client As Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoapClient = New Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoapClient
 
         ' The array is sized Count + 1 because the extra last slot carries the GUID line.
         Dim request(orderRequest.Items.Count) As String

@@ -346,4 +346,19 @@ Public Class WSMotoKlientSoapClient
     Public Function ZapiszPobranieDanychLZ(ByVal fiks As String, ByVal motonet As String, ByVal pobrane_id As Integer) As Boolean Implements Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoap.ZapiszPobranieDanychLZ
         Return MyBase.Channel.ZapiszPobranieDanychLZ(fiks, motonet, pobrane_id)
     End Function
+    Public Function ZwrocNumeryLZ(ByVal fiks As String, ByVal nr_kontrahenta_motonet As String, ByVal data As Date) As String() Implements Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoap.ZwrocNumeryLZ
+        Return MyBase.Channel.ZwrocNumeryLZ(fiks, nr_kontrahenta_motonet, data)
+    End Function
+    
+    Public Function ZwrocPozycjeLZ(ByVal fiks As String, ByVal nr_kontrahenta_motonet As String, ByVal id_dokumentu As String) As String() Implements Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoap.ZwrocPozycjeLZ
+        Return MyBase.Channel.ZwrocPozycjeLZ(fiks, nr_kontrahenta_motonet, id_dokumentu)
+    End Function
+    
+    Public Function ZwrocNumeryFKZ(ByVal fiks As String, ByVal nr_kontrahenta_motonet As String, ByVal data As Date) As String() Implements Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoap.ZwrocNumeryFKZ
+        Return MyBase.Channel.ZwrocNumeryFKZ(fiks, nr_kontrahenta_motonet, data)
+    End Function
+    
+    Public Function ZwrocPozycjeFKZ(ByVal fiks As String, ByVal nr_kontrahenta_motonet As String, ByVal id_dokumentu As Integer) As String() Implements Core.OnlineWSSupplier.Motoprofil.WSMotoKlientSoap.ZwrocPozycjeFKZ
+        Return MyBase.Channel.ZwrocPozycjeFKZ(fiks, nr_kontrahenta_motonet, id_dokumentu)
+    End Function
 End Class

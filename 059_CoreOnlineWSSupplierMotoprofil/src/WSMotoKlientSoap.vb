@@ -225,4 +225,23 @@ Public Interface WSMotoKlientSoap
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
     Function ZapiszPobranieDanychLZ(ByVal fiks As String, ByVal motonet As String, ByVal pobrane_id As Integer) As Boolean
     
+    ''' <summary>
+    ''' Delivery notes (LZ) and credit notes (FKZ) of a day, and the lines of one of them, as 023 calls them.
+    ''' </summary>
+    <System.ServiceModel.OperationContractAttribute(Action:="http://moto-profil.pl/ZwrocNumeryLZ", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function ZwrocNumeryLZ(ByVal fiks As String, ByVal nr_kontrahenta_motonet As String, ByVal data As Date) As String()
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="http://moto-profil.pl/ZwrocPozycjeLZ", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function ZwrocPozycjeLZ(ByVal fiks As String, ByVal nr_kontrahenta_motonet As String, ByVal id_dokumentu As String) As String()
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="http://moto-profil.pl/ZwrocNumeryFKZ", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function ZwrocNumeryFKZ(ByVal fiks As String, ByVal nr_kontrahenta_motonet As String, ByVal data As Date) As String()
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="http://moto-profil.pl/ZwrocPozycjeFKZ", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function ZwrocPozycjeFKZ(ByVal fiks As String, ByVal nr_kontrahenta_motonet As String, ByVal id_dokumentu As Integer) As String()
+    
 End Interface

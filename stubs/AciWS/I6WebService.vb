@@ -8,9 +8,23 @@ Namespace Core.AciWS
 
         ''' <summary>Vysledek dotazu Name (napr. ComShipTo) jako XML.</summary>
         Public Function GetResult(ByVal Name As String) As Xml.XmlNode
+            Return Dotaz("GetResult?name=" & Uri.EscapeDataString(Name))
+        End Function
+
+        ''' <summary>Vysledek dotazu Name za obdobi From - [To] (napr. ACIInvList: hlavicky dokladu).</summary>
+        Public Function GetResultByFromTo(ByVal Name As String, ByVal From As Date, ByVal [To] As Date) As Xml.XmlNode
+            Return Dotaz("GetResultByFromTo?name=" & Uri.EscapeDataString(Name) & "&from=" & Format(From, "yyyy-MM-ddTHH:mm:ss") & "&to=" & Format([To], "yyyy-MM-ddTHH:mm:ss"))
+        End Function
+
+        ''' <summary>Vysledek dotazu Name pro doklad Code (napr. ACIDocTrDel: polozky dodaciho listu).</summary>
+        Public Function GetResultByCode(ByVal Name As String, ByVal Code As String) As Xml.XmlNode
+            Return Dotaz("GetResultByCode?name=" & Uri.EscapeDataString(Name) & "&code=" & Uri.EscapeDataString(Code))
+        End Function
+
+        Private Function Dotaz(ByVal Cesta As String) As Xml.XmlNode
             Using wc As New Net.WebClient With {.Credentials = Credentials, .Encoding = Text.Encoding.UTF8}
                 Dim doc As New Xml.XmlDocument
-                doc.LoadXml(wc.DownloadString(Url & "GetResult?name=" & Uri.EscapeDataString(Name)))
+                doc.LoadXml(wc.DownloadString(Url & Cesta))
                 Return doc.DocumentElement
             End Using
         End Function

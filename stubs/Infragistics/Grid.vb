@@ -903,6 +903,12 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim c = Shown
             If c IsNot Nothing Then c.DataGridView.InvalidateCell(c)
         End Sub
+        ''' <summary>Styl bunky: styl jejiho sloupce.</summary>
+        Public ReadOnly Property StyleResolved As ColumnStyle
+            Get
+                Return Column_.Style
+            End Get
+        End Property
     End Class
 
     Public Class CellsCollection

@@ -48,6 +48,16 @@ Public Class ExchangeRates
         ' The contracts' items (048): a contract's document and its foreign-currency payments.
         UkoncenyDoklad = Agreement
         Zahraniční_platby = Payment
+        ' The rates that 023's supplier imports name: documents received from a supplier.
+        Customer = BuyInvoice
+        Issued = BuyInvoice
+        SupplyOrder = BuyInvoice
+        Invoices = BuyInvoice
+        ExchangeRateInvoice = BuyInvoice
+        Purchases_IssuedDocs = BuyInvoice
+        Native = _base
+        Riziko = _base
+        Sales = SellInvoice
     End Enum
 
     ''' <summary>

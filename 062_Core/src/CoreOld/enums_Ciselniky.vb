@@ -5,6 +5,8 @@ Partial Public Class CoreOld
         SmlouvyTypy = 48001
         ''' <summary>Pozice stran smlouvy (048, SMLOUVY.ID_Pozice_1 a ID_Pozice_2).</summary>
         SmlouvyPozice = 48002
+        ''' <summary>Meny (19), jak je plni 023.</summary>
+        Měna = 19
     End Enum
 
     ''' <summary>Sloupce polozky ciselniku men (19): Val_2 kod meny.</summary>

@@ -22,6 +22,19 @@ Public Class EDIOnline
         polcar_ws = 4
         gallenex = 5
         geparts = 6
+        Online = 7
     End Enum
+
+    Private Shared iInterface As IEDI = Nothing
+
+    Public Shared Sub SetNew(ByVal Value As IEDI)
+        iInterface = Value
+    End Sub
+
+    Public Shared ReadOnly Property GetInterface As IEDI
+        Get
+            Return iInterface
+        End Get
+    End Property
 End Class
 End Namespace

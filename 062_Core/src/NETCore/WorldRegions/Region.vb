@@ -12,6 +12,14 @@ Public Class Region
         ČESKÁREPUBLIKA = 1
         CZSK = 2
         SK = 3
+        ' As 023's supplier imports name them: home (CZK) and the rest of the world (RALMETECCurrency.Regions.Other).
+        CZK = 1
+        RoW = 3
+        CR = 1
+        Czech = 1
+        EU = 2
+        Evropa = 2
+        SR = SK
     End Enum
 
     ''' <summary>Oblast statu IDStat: tuzemsko, je-li to stat firmy (CZ), jinak ostatni.</summary>

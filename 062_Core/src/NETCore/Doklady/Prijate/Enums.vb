@@ -15,6 +15,15 @@ Namespace NETCore.Doklady.Prijate.Enums
         Vse = 0
         Zbozi = 1
         PolozkaSkladova = Zbozi
+        ' Jak je jmenuji importy dokladu od dodavatelu (023): nakupni polozky (zbozi).
+        Nakup = Zbozi
+        Polozkove = Zbozi
+        jen_x = Zbozi
+        Nakupni = Zbozi
+        Jednoduche = Zbozi
+        Cena_s_DPH = Zbozi
+        MnozstvoveZmeny_CenaPoJednotkach = Zbozi
+        Skupiny = Zbozi
     End Enum
 
 End Namespace

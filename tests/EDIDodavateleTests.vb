@@ -1,0 +1,163 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports System.Xml.Serialization
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' 023's on-line exchange with suppliers: the imports of a supplier's delivery notes from its web
+''' service (ImportPrijDodListyGALLENEX, ImportPrijDodListyPolcar; 009's received-documents lists
+''' open them, 009 is not in the build) against the suppliers' stand-in services (stubs/GallenexWS,
+''' stubs/PolcarWS) on this machine, whose store each test fills.
+''' </summary>
+<Collection("Start")>
+Public Class EDIDodavateleTests
+    Implements IDisposable
+
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+    Private ReadOnly Store As String = Path.Combine(Path.GetTempPath, "edionline_" & Guid.NewGuid.ToString("N"))
+    Private ReadOnly Supplier As Integer
+    Private ReadOnly Product As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        Directory.CreateDirectory(Store)
+        Supplier = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, JeDodavatel_Zkratka) VALUES (N'EDIONLINE dodavatel', 0, N'EDO'); SELECT SCOPE_IDENTITY()"))
+        Product = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'EDIONLINE-1'); SELECT SCOPE_IDENTITY()"))
+        ' The supplier's code SUP-100 is our product (minicross); SUP-999 is nobody's.
+        Value("INSERT INTO SYSTEM_Kontakty_Cross (ID_Kontakt, ID_Produkt, Cizi_Kod) VALUES (@ID, " & Product & ", N'SUP-100')", Supplier)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID)", Supplier)
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", Supplier)
+        Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt=@ID", Supplier)
+        Value("DELETE FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID", Supplier)
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Supplier)
+        Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID", Product)
+        Directory.Delete(Store, True)
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
+    End Sub
+
+#Region "Helpers"
+    Private Shared Function FreePort() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        FreePort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+    End Function
+
+    ''' <summary>The supplier's service settings for the centre, as the supplier's card keeps them.</summary>
+    Private Function Configuration(Xml As String) As Action(Of Integer)
+        Return Sub(IDStredisko) Value("INSERT INTO SYSTEM_Kontakty_EDISettings (IDPartner, IDStredisko, OnlineWSConfiguration) VALUES (@ID, " & IDStredisko & ", N'" & Xml & "')", Supplier)
+    End Function
+
+    Private Sub Save(Of T)(RelPath As String, Doc As T)
+        Dim f = Path.Combine(Store, RelPath)
+        Directory.CreateDirectory(Path.GetDirectoryName(f))
+        Using w = File.Create(f)
+            Call New XmlSerializer(GetType(T)).Serialize(w, Doc)
+        End Using
+    End Sub
+
+    ''' <summary>Fetches the notes, ticks them in the grid and imports them, as the user does; returns the import's log.</summary>
+    Private Function FetchAndImport(F As Ixleza.Controls.IForm, Configure As Action(Of Integer)) As String
+        ' A message box the screen shows (a failed fetch) is closed and its text fails the test.
+        Dim Messages As New List(Of String)
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso x IsNot F)
+                                      If Dlg Is Nothing Then Return
+                                      Dim Text = Dlg.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                      Messages.Add(If(Text Is Nothing, Dlg.Text, CStr(Text.GetValue(Dlg))))
+                                      Dlg.Close()
+                                  End Sub
+            Tick.Start()
+            F.Show()
+            Application.DoEvents()
+            ' The centre whose login to the service is used.
+            Dim Centre = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboStredisko")
+            Centre.SelectedIndex = 0
+            Configure(CInt(Centre.Value))
+            ' Yesterday and today.
+            Find(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(F, "dtDateFrom").Value = Date.Today.AddDays(-1)
+            Find(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(F, "dtDateTo").Value = Date.Today
+            Find(Of Ixleza.Controls.IStandardButton)(F, "btnGetEdiOnline").PerformClick()
+            Assert.Empty(Messages)
+            Dim Grid = Find(Of UltraGrid)(F, "grd")
+            Assert.Equal(1, Grid.Rows.Count)
+            Grid.Rows(0).Cells("Selected").Value = True
+            Find(Of Ixleza.Controls.IStandardButton)(F, "btn_ImportStart").PerformClick()
+            Assert.Empty(Messages)
+        End Using
+        Return Find(Of Ixleza.Controls.ITextEditor)(F, "txtResult").Text
+    End Function
+
+    ''' <summary>The received document of the supplier with that number: its items' product (-1 none) and quantity.</summary>
+    Private Function Items(Cislo As String) As List(Of Tuple(Of Integer, Double))
+        Dim l As New List(Of Tuple(Of Integer, Double))
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("SELECT isnull(p.ID_Produkt,-1), p.Mnozstvi_Prijem FROM DOKLADY_Polozky p JOIN DOKLADY d ON d.ID=p.ID_Doklad WHERE d.ID_Kontakt=@ID AND d.Cislo_Dokladu=@Cislo ORDER BY p.ID", cn)
+            cm.Parameters.AddWithValue("@ID", Supplier)
+            cm.Parameters.AddWithValue("@Cislo", Cislo)
+            Using r = cm.ExecuteReader
+                While r.Read
+                    l.Add(Tuple.Create(CInt(r(0)), CDbl(r(1))))
+                End While
+            End Using
+        End Using
+        Return l
+    End Function
+#End Region
+
+    ''' <summary>
+    ''' GALLENEX: today's delivery note of the supplier's service becomes a received document with its
+    ''' items; the line whose code is in no minicross is kept without a product and the log says so.
+    ''' </summary>
+    <Fact>
+    Public Sub Gallenex_DeliveryNotesOfTheServiceAreImported()
+        Dim Port = FreePort()
+        GallenexWS.Server.Start(Port, Store)
+        Environment.SetEnvironmentVariable("IXLEZA_GALLENEX_URL", "http://127.0.0.1:" & Port & "/")
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak1;heslo1;EDIONLINE zákazník")
+        Dim Conf = Configuration("<Configuration GallenexLogin=""zak1"" GallenexPassword=""heslo1""/>")
+        Save("dodaci/DL1.xml", New Core.wsGallenex2.doklad With {.cislo = "EDIONLINE-DL1", .datum = Date.Today, .polozky = {
+             New Core.wsGallenex2.dokladPolozky With {.APMid = "SUP-100", .nazev = "Filtr", .pocetKs = 2, .cena = 300},
+             New Core.wsGallenex2.dokladPolozky With {.APMid = "SUP-999", .nazev = "Neznámý", .pocetKs = 1, .cena = 50}}})
+
+        Dim Log As String
+        Using F As New IxleZa.EDI.ImportPrijDodListyGALLENEX(Supplier)
+            Log = FetchAndImport(F, Conf)
+        End Using
+
+        Assert.Equal({Tuple.Create(Product, 2.0), Tuple.Create(-1, 1.0)}, Items("EDIONLINE-DL1"))
+        Assert.Contains("SUP-999 Položka nenalezena v převodníku MiniCROSS", Log)
+    End Sub
+
+    ''' <summary>
+    ''' Polcar: the service's shipping note for our delivery address becomes a received delivery note;
+    ''' a second import of the same note makes no second document.
+    ''' </summary>
+    <Fact>
+    Public Sub Polcar_ShippingNotesOfTheServiceAreImportedOnce()
+        Dim Port = FreePort()
+        PolcarWS.Server.Start(Port, Store)
+        Environment.SetEnvironmentVariable("IXLEZA_POLCAR_URL", "http://127.0.0.1:" & Port & "/")
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak2;heslo2;D1;C77")
+        Dim Conf = Configuration("<Configuration PolcarLogin=""zak2"" PolcarPassword=""heslo2"" PolcarWZDistributorCode=""D1"" PolcarWZCustomerNumber=""C77"" PolcarWZLanguageID=""1"" PolcarWZShippingAddressCode=""A1"" PolcarBrand=""POLCAR"" PolcarWZWriteComment=""True""/>")
+        Save("wz/C77_1.xml", New Core.wsPolcarEcarOrderService.ShippingNote With {.ShippingNoteNumber = "EDIONLINE-WZ1", .ReleaseDate = Date.Today, .Completed = True, .AddressSymbol = "A1", .ShippingNoteItems = {
+             New Core.wsPolcarEcarOrderService.ShippingNoteItem With {.PartNumber = "SUP-100", .Price = 120, .QuantityOrdered = 3, .QuantityCollected = 3}}})
+
+        For i = 1 To 2
+            Using F As New IxleZa.EDI.ImportPrijDodListyPolcar(Supplier)
+                FetchAndImport(F, If(i = 1, Conf, Sub(x) Return))
+            End Using
+        Next
+
+        Assert.Equal({Tuple.Create(Product, 3.0)}, Items("EDIONLINE-WZ1"))
+    End Sub
+
+End Class
