@@ -6,9 +6,10 @@ Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>
 ''' 023's on-line exchange with suppliers: the imports of a supplier's delivery notes from its web
-''' service (ImportPrijDodListyGALLENEX, ImportPrijDodListyPolcar; 009's received-documents lists
-''' open them, 009 is not in the build) against the suppliers' stand-in services (stubs/GallenexWS,
-''' stubs/PolcarWS) on this machine, whose store each test fills.
+''' service (ImportPrijDodListyGALLENEX, ImportPrijDodListyPolcar, ImportPrijDodListyACI) and of its invoices
+''' (ImportDokladyGALLENEX), which 009's received-documents lists open (009 is not in the build),
+''' against the suppliers' stand-in services (stubs/GallenexWS, stubs/PolcarWS, stubs/AciWS) on this machine,
+''' whose store each test fills.
 ''' </summary>
 <Collection("Start")>
 Public Class EDIDodavateleTests
@@ -50,6 +51,11 @@ Public Class EDIDodavateleTests
         l.Stop()
     End Function
 
+    ' Each service answers on one port for the whole run; a test hands it its own store.
+    Private Shared ReadOnly GallenexPort As Integer = FreePort()
+    Private Shared ReadOnly PolcarPort As Integer = FreePort()
+    Private Shared ReadOnly AciPort As Integer = FreePort()
+
     ''' <summary>The supplier's service settings for the centre, as the supplier's card keeps them.</summary>
     Private Function Configuration(Xml As String) As Action(Of Integer)
         Return Sub(IDStredisko) Value("INSERT INTO SYSTEM_Kontakty_EDISettings (IDPartner, IDStredisko, OnlineWSConfiguration) VALUES (@ID, " & IDStredisko & ", N'" & Xml & "')", Supplier)
@@ -64,7 +70,7 @@ Public Class EDIDodavateleTests
     End Sub
 
     ''' <summary>Fetches the notes, ticks them in the grid and imports them, as the user does; returns the import's log.</summary>
-    Private Function FetchAndImport(F As Ixleza.Controls.IForm, Configure As Action(Of Integer)) As String
+    Private Function FetchAndImport(F As Ixleza.Controls.IForm, Configure As Action(Of Integer), Optional Rows As Integer = 1) As String
         ' A message box the screen shows (a failed fetch) is closed and its text fails the test.
         Dim Messages As New List(Of String)
         Using Tick As New Timer With {.Interval = 100}
@@ -88,8 +94,10 @@ Public Class EDIDodavateleTests
             Find(Of Ixleza.Controls.IStandardButton)(F, "btnGetEdiOnline").PerformClick()
             Assert.Empty(Messages)
             Dim Grid = Find(Of UltraGrid)(F, "grd")
-            Assert.Equal(1, Grid.Rows.Count)
-            Grid.Rows(0).Cells("Selected").Value = True
+            Assert.Equal(Rows, Grid.Rows.Count)
+            For Each Row As UltraGridRow In Grid.Rows
+                Row.Cells("Selected").Value = True
+            Next
             Find(Of Ixleza.Controls.IStandardButton)(F, "btn_ImportStart").PerformClick()
             Assert.Empty(Messages)
         End Using
@@ -119,7 +127,7 @@ Public Class EDIDodavateleTests
     ''' </summary>
     <Fact>
     Public Sub Gallenex_DeliveryNotesOfTheServiceAreImported()
-        Dim Port = FreePort()
+        Dim Port = GallenexPort
         GallenexWS.Server.Start(Port, Store)
         Environment.SetEnvironmentVariable("IXLEZA_GALLENEX_URL", "http://127.0.0.1:" & Port & "/")
         File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak1;heslo1;EDIONLINE zákazník")
@@ -143,7 +151,7 @@ Public Class EDIDodavateleTests
     ''' </summary>
     <Fact>
     Public Sub Polcar_ShippingNotesOfTheServiceAreImportedOnce()
-        Dim Port = FreePort()
+        Dim Port = PolcarPort
         PolcarWS.Server.Start(Port, Store)
         Environment.SetEnvironmentVariable("IXLEZA_POLCAR_URL", "http://127.0.0.1:" & Port & "/")
         File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak2;heslo2;D1;C77")
@@ -158,6 +166,61 @@ Public Class EDIDodavateleTests
         Next
 
         Assert.Equal({Tuple.Create(Product, 3.0)}, Items("EDIONLINE-WZ1"))
+    End Sub
+
+    ''' <summary>
+    ''' GALLENEX invoices: an invoice of the service becomes a received invoice, its quantity counted in
+    ''' the supplier's packs (minicross: 10 a pack), a credit note a received credit note with the
+    ''' quantities negative; a line of no quantity is left out.
+    ''' </summary>
+    <Fact>
+    Public Sub Gallenex_InvoicesAndCreditNotesOfTheServiceAreImported()
+        Dim Port = GallenexPort
+        GallenexWS.Server.Start(Port, Store)
+        Environment.SetEnvironmentVariable("IXLEZA_GALLENEX_URL", "http://127.0.0.1:" & Port & "/")
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak3;heslo3;EDIONLINE zákazník")
+        Value("UPDATE SYSTEM_Kontakty_Cross SET UnitPerPackage=10 WHERE ID_Kontakt=@ID", Supplier)
+        Dim Conf = Configuration("<Configuration GallenexLogin=""zak3"" GallenexPassword=""heslo3""/>")
+        Save("faktury/FA1.xml", New Core.wsGallenex2.doklad2 With {.cislo = "EDIONLINE-FA1", .datum = Date.Today, .polozky = {
+             New Core.wsGallenex2.dokladPolozky2 With {.APMid = "SUP-100", .pocetKs = 2, .cena = 1000},
+             New Core.wsGallenex2.dokladPolozky2 With {.APMid = "SUP-999", .pocetKs = 0, .cena = 0}}})
+        Save("dobropisy/DB1.xml", New Core.wsGallenex2.doklad2 With {.cislo = "EDIONLINE-DB1", .datum = Date.Today, .polozky = {
+             New Core.wsGallenex2.dokladPolozky2 With {.APMid = "SUP-100", .pocetKs = 1, .cena = 500}}})
+
+        Using F As New IxleZa.EDI.ImportDokladyGALLENEX(Supplier)
+            FetchAndImport(F, Conf, 2)
+        End Using
+
+        Assert.Equal({Tuple.Create(Product, 20.0)}, Items("EDIONLINE-FA1"))
+        Assert.Equal({Tuple.Create(Product, -10.0)}, Items("EDIONLINE-DB1"))
+        Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-FA1'", Supplier)))
+        Assert.Equal(8, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-DB1'", Supplier)))
+    End Sub
+
+    ''' <summary>
+    ''' ACI: the service's delivery note for one of our delivery addresses becomes a received delivery
+    ''' note; a note for an address that is not ours is not listed.
+    ''' </summary>
+    <Fact>
+    Public Sub Aci_DeliveryNotesForOurDeliveryAddressesAreImported()
+        Dim Port = AciPort
+        AciWS.Server.Start(Port, Store)
+        Environment.SetEnvironmentVariable("IXLEZA_ACIWS_URL", "http://127.0.0.1:" & Port & "/I6WebService/")
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak4;heslo4")
+        Dim Conf = Configuration("<Configuration AciLogin=""zak4"" AciPassword=""heslo4"" DeliveryAdress=""P1;P2""/>")
+        Directory.CreateDirectory(Path.Combine(Store, "doklady"))
+        For Each d In {Tuple.Create("EDIONLINE-ACI1", "P2"), Tuple.Create("EDIONLINE-ACI2", "P9")}
+            Call New XElement("Delivery", New XAttribute("Id", d.Item1.Last), New XAttribute("Code", d.Item1), New XAttribute("DateAcc", Date.Today.ToString("yyyy-MM-dd")),
+                 New XAttribute("ValCur", "360"), New XAttribute("CstId", d.Item2),
+                 New XElement("StoOper", New XAttribute("Id", "11"), New XAttribute("StiCode", "SUP-100"), New XAttribute("StiName", "Filtr"), New XAttribute("Qty", "3"), New XAttribute("PrcCur", "120"))).Save(Path.Combine(Store, "doklady", d.Item1 & ".xml"))
+        Next
+
+        Using F As New IxleZa.EDI.ImportPrijDodListyACI(Supplier)
+            FetchAndImport(F, Conf)
+        End Using
+
+        Assert.Equal({Tuple.Create(Product, 3.0)}, Items("EDIONLINE-ACI1"))
+        Assert.Empty(Items("EDIONLINE-ACI2"))
     End Sub
 
 End Class

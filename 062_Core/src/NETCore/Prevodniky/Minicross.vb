@@ -16,12 +16,12 @@ Public Class Minicross
         Public CisloDodavatele As String
         ''' <summary>Nase polozka (produkt ID_Produkt), pod kterou se kod dodavatele zapisuje na doklady; -1, kdyz neni.</summary>
         Public IDSkupina As Integer
-        ''' <summary>Mnozstvi v baleni dodavatele (0: neuvedeno).</summary>
+        ''' <summary>Kusu v baleni dodavatele (1, kdyz neni uvedeno).</summary>
         Public UnitPerPackage As Double
     End Structure
 
     Private Shared Function Nacti(ByVal Where As String, ByVal ParamArray Hodnoty() As Object) As MinicrossItem
-        Dim r As New MinicrossItem With {.ID = -1, .IDDodavatel = -1, .IDProdukt = -1, .IDSkupina = -1}
+        Dim r As New MinicrossItem With {.ID = -1, .IDDodavatel = -1, .IDProdukt = -1, .IDSkupina = -1, .UnitPerPackage = 1}
         Dim cm As New SqlCommand("SELECT TOP 1 ID, ID_Kontakt, ID_Produkt, Cizi_Kod, Znacka, Prefix, UnitPerPackage FROM SYSTEM_Kontakty_Cross WHERE " & Where & " ORDER BY ID", Database.Connection)
         Dim rd As SqlDataReader = Nothing
         Try
@@ -38,7 +38,7 @@ Public Class Minicross
                 r.Znacka = rd("Znacka") & ""
                 r.Prefix = rd("Prefix") & ""
                 r.IDSkupina = If(r.IDProdukt > 0, r.IDProdukt, -1)
-                r.UnitPerPackage = Val(rd("UnitPerPackage") & "")
+                If Val(rd("UnitPerPackage") & "") > 0 Then r.UnitPerPackage = Val(rd("UnitPerPackage") & "")
             End If
         Finally
             Database.Close(rd, cm)
