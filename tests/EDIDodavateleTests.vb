@@ -7,7 +7,7 @@ Imports Infragistics.Win.UltraWinGrid
 ''' <summary>
 ''' 023's on-line exchange with suppliers: the imports of a supplier's delivery notes from its web
 ''' service (ImportPrijDodListyGALLENEX, ImportPrijDodListyPolcar, ImportPrijDodListyACI) and of its invoices
-''' (ImportDokladyGALLENEX), which 009's received-documents lists open (009 is not in the build),
+''' (ImportDokladyGALLENEX, ImportDokladyACI), which 009's received-documents lists open (009 is not in the build),
 ''' against the suppliers' stand-in services (stubs/GallenexWS, stubs/PolcarWS, stubs/AciWS) on this machine,
 ''' whose store each test fills.
 ''' </summary>
@@ -221,6 +221,35 @@ Public Class EDIDodavateleTests
 
         Assert.Equal({Tuple.Create(Product, 3.0)}, Items("EDIONLINE-ACI1"))
         Assert.Empty(Items("EDIONLINE-ACI2"))
+    End Sub
+
+    ''' <summary>
+    ''' ACI invoices: an invoice of the service becomes a received invoice, a document of a negative
+    ''' total a received credit note.
+    ''' </summary>
+    <Fact>
+    Public Sub Aci_InvoicesAndCreditNotesOfTheServiceAreImported()
+        Dim Port = AciPort
+        AciWS.Server.Start(Port, Store)
+        Environment.SetEnvironmentVariable("IXLEZA_ACIWS_URL", "http://127.0.0.1:" & Port & "/I6WebService/")
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak5;heslo5")
+        Dim Conf = Configuration("<Configuration AciLogin=""zak5"" AciPassword=""heslo5"" DeliveryAdress=""P1""/>")
+        Directory.CreateDirectory(Path.Combine(Store, "doklady"))
+        For Each d In {Tuple.Create("EDIONLINE-ACIFA", 3), Tuple.Create("EDIONLINE-ACIDB", -1)}
+            Call New XElement("Invoice", New XAttribute("Id", "7"), New XAttribute("Code", d.Item1), New XAttribute("DateAcc", Date.Today.ToString("yyyy-MM-dd")),
+                 New XAttribute("ValCur", CStr(d.Item2 * 120)), New XAttribute("CstId", "P1"),
+                 New XElement("InvItem", New XAttribute("Id", "71"), New XAttribute("StiCode", "SUP-100"), New XAttribute("StiName", "Filtr"), New XAttribute("Qty", CStr(d.Item2)),
+                              New XAttribute("TaxRate", "21"), New XAttribute("PrcCur", "120"), New XAttribute("PrcTaxCur", "145"), New XAttribute("Currency", "CZK"))).Save(Path.Combine(Store, "doklady", d.Item1 & ".xml"))
+        Next
+
+        Using F As New IxleZa.EDI.ImportDokladyACI(Supplier, IxleZa.EDI.ImportDokladyACI.ImportType.Invoices)
+            FetchAndImport(F, Conf, 2)
+        End Using
+
+        Assert.Equal({Tuple.Create(Product, 3.0)}, Items("EDIONLINE-ACIFA"))
+        Assert.Equal({Tuple.Create(Product, -1.0)}, Items("EDIONLINE-ACIDB"))
+        Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIFA'", Supplier)))
+        Assert.Equal(8, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIDB'", Supplier)))
     End Sub
 
 End Class
