@@ -5,11 +5,12 @@ Imports Core.Login.Enums
 Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>
-''' 023's on-line exchange with suppliers: the imports of a supplier's delivery notes from its web
-''' service (ImportPrijDodListyGALLENEX, ImportPrijDodListyPolcar, ImportPrijDodListyACI) and of its invoices
-''' (ImportDokladyGALLENEX, ImportDokladyACI), which 009's received-documents lists open (009 is not in the build),
-''' against the suppliers' stand-in services (stubs/GallenexWS, stubs/PolcarWS, stubs/AciWS) on this machine,
-''' whose store each test fills.
+''' 023's on-line exchange with suppliers: the imports of a supplier's delivery notes
+''' (ImportPrijDodListyGALLENEX, ImportPrijDodListyPolcar, ImportPrijDodListyACI) and invoices
+''' (ImportDokladyGALLENEX, ImportDokladyACI, ImportDokladyGeParts) from its web service, which
+''' 009's received-documents lists open (009 is not in the build), against the suppliers' stand-in
+''' services on this machine (stubs/GallenexWS, PolcarWS, AciWS, MotoprofilWS), whose store each
+''' test fills.
 ''' </summary>
 <Collection("Start")>
 Public Class EDIDodavateleTests
@@ -55,6 +56,7 @@ Public Class EDIDodavateleTests
     Private Shared ReadOnly GallenexPort As Integer = FreePort()
     Private Shared ReadOnly PolcarPort As Integer = FreePort()
     Private Shared ReadOnly AciPort As Integer = FreePort()
+    Private Shared ReadOnly MotoprofilPort As Integer = FreePort()
 
     ''' <summary>The supplier's service settings for the centre, as the supplier's card keeps them.</summary>
     Private Function Configuration(Xml As String) As Action(Of Integer)
@@ -250,6 +252,27 @@ Public Class EDIDodavateleTests
         Assert.Equal({Tuple.Create(Product, -1.0)}, Items("EDIONLINE-ACIDB"))
         Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIFA'", Supplier)))
         Assert.Equal(8, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIDB'", Supplier)))
+    End Sub
+
+    ''' <summary>
+    ''' GeParts (the MotoProfil service through 059's client, at the address the supplier's settings
+    ''' give): the service's invoice of the day becomes a received delivery note with its items; the
+    ''' item whose index is in no minicross is kept without a product.
+    ''' </summary>
+    <Fact>
+    Public Sub GeParts_InvoicesOfTheServiceAreImported()
+        Dim Port = MotoprofilPort
+        MotoprofilWS.Server.Start(Port, Store)
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "FIKS6;K6")
+        Directory.CreateDirectory(Path.Combine(Store, "faktury"))
+        File.WriteAllLines(Path.Combine(Store, "faktury", "EDIONLINE-GP1.txt"), {Date.Today.ToString("yyyy-MM-dd") & "|290", "X|SUP-100|M1|2|120|Filtr", "X|SUP-999|M2|1|50|Neznámý"})
+        Dim Conf = Configuration("<Configuration fiks=""FIKS6"" nr_kontrahenta_motonet=""K6"" webServiceAdress=""http://127.0.0.1:" & Port & "/WSMotoKlient.asmx""/>")
+
+        Using F As New IxleZa.EDI.ImportDokladyGeParts(Supplier, IxleZa.EDI.ImportDokladyGeParts.ImportType.Invoices)
+            FetchAndImport(F, Conf)
+        End Using
+
+        Assert.Equal({Tuple.Create(Product, 2.0), Tuple.Create(-1, 1.0)}, Items("EDIONLINE-GP1"))
     End Sub
 
 End Class
