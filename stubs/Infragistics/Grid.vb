@@ -918,6 +918,12 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return c IsNot Nothing AndAlso c.DataGridView.CurrentCell Is c
             End Get
         End Property
+        ''' <summary>Styl bunky: styl jejiho sloupce.</summary>
+        Public ReadOnly Property StyleResolved As ColumnStyle
+            Get
+                Return Column_.Style
+            End Get
+        End Property
     End Class
 
     Public Class CellsCollection

@@ -53,6 +53,16 @@ Public Class ExchangeRates
         Zahraniční_platby = Payment
         ' The supplier orders of the statistics (041).
         DODAVATELSKE_FAKTURY = BuyInvoice
+        ' The rates that 023's supplier imports name: documents received from a supplier.
+        Customer = BuyInvoice
+        Issued = BuyInvoice
+        SupplyOrder = BuyInvoice
+        Invoices = BuyInvoice
+        ExchangeRateInvoice = BuyInvoice
+        Purchases_IssuedDocs = BuyInvoice
+        Native = _base
+        Riziko = _base
+        Sales = SellInvoice
     End Enum
 
     ''' <summary>
