@@ -69,4 +69,5 @@ Public Enum SearchOptions
     CodeAndDes = StartWith
     ' Full-like search of 039's asset list: the stored value contains the entered value.
     Fulllike = Contains
+    BeginsWith = StartWith
 End Enum

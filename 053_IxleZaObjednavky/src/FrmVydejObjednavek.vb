@@ -11,7 +11,7 @@ Imports Core.NETCore
 
 
 Partial Public Class FrmVydejObjednavek
-    Implements Ixleza.Controls.IForm
+    Inherits Ixleza.Controls.IForm
 
 #Region "Methods"
     ''' <summary>

@@ -23,7 +23,7 @@ Public Class Synaptic_Objednavky_Navrh
         Grd.DataSource = Navrh.Dataset.Tables(0)
         NacistSloupce()
         NacistInfo()
-        Grd.Rows.Refresh(RefreshRow.ReloadData)
+        Grd.Rows.Refresh(Infragistics.Win.UltraWinGrid.RefreshRow.ReloadData)
     End Sub
     Public Sub NacistInfo()
         ' Reads the single proposal row selected by Navrh.IDNavrh through a parameter. If no row

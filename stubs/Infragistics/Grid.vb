@@ -591,6 +591,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property ToolTipText As String
         Public Property Fixed As Boolean
         Public Property Enabled As Boolean = True
+        Public Property FixedHeaderIndicator As FixedHeaderIndicator
     End Class
 
     Public Class RowLayoutColumnInfo
@@ -1170,6 +1171,9 @@ Namespace Infragistics.Win.UltraWinGrid
         End Function
         Public Function GetCellText(column As UltraGridColumn) As String
             Return Cells(column).Text
+        End Function
+        Public Function GetCellValue(key As String) As Object
+            Return Cells(key).Value
         End Function
     End Class
 

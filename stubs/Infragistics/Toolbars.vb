@@ -57,6 +57,7 @@ Namespace Infragistics.Win.UltraWinToolbars
     End Enum
     Public Enum StateButtonToolbarDisplayStyle
         [Default] = 0 : Glyph : Inherit
+        OnlyText
     End Enum
     Public Enum StateButtonMenuDisplayStyle
         [Default] = 0 : DisplayCheckmark : DisplayToolImage

@@ -21,7 +21,7 @@ Public Class Data
         End Get
     End Property
 
-    Default Public Property Radek(ByVal Index As Integer) As SynDataRow
+    Default Public Property Item(ByVal Index As Integer) As SynDataRow
         Get
             Return iRadky(Index)
         End Get

@@ -569,7 +569,7 @@ Public Class NavrhObjednavky
         cmd.Parameters.AddWithValue("@Result_Zkratka", If(Radek.St_Result.Zkratka, ""))
         cmd.Parameters.AddWithValue("@Result_Nazev", If(Radek.St_Result.Nazev, ""))
         ' Data stores the row's DYN_Cols text; a missing value is saved as an empty string.
-        cmd.Parameters.AddWithValue("@Data", If(Radek.DYN_Cols, ""))
+        cmd.Parameters.AddWithValue("@Data", If(Radek.DYN_Cols_String, ""))
         cmd.ExecuteNonQuery()
         RetVal = NewID
         Database.Close(cmd)
@@ -620,7 +620,7 @@ Public Class NavrhObjednavky
                     NovaVeta.St_Result = st_result
                     ' Only the stored Data text is restored; supplier prices and stock are not
                     ' queried again on load.
-                    NovaVeta.DYN_Cols = Trim(dr("Data") & "")
+                    NovaVeta.DYN_Cols_String = Trim(dr("Data") & "")
 
                     ' Rows are appended to the existing list, so calling LoadFromDB again on the
                     ' same object adds the rows a second time.

@@ -17,14 +17,14 @@ Public Class SynDataRow
         For a As Integer = 0 To Vyrobci.Pocet - 1
             ReDim Preserve iDyn_Col(iDyn_Col.Length)
             mDC = New DYN_Cols
-            mDC.IDDodavatel = Vyrobci.Vyrobce(a).ID
+            mDC.IDDodavatel = Vyrobci.Item(a).ID
             iDyn_Col(iDyn_Col.Length - 2) = mDC
         Next
     End Sub
 
     Private iDyn_Col() As DYN_Cols
 
-    Default Property DYN_Cols(ByVal IDDodavatel As Integer) As DYN_Cols
+    Default Property Item(ByVal IDDodavatel As Integer) As DYN_Cols
         Get
             ' An unknown supplier ID returns a fresh default that is not stored, so changes to it
             ' are lost.

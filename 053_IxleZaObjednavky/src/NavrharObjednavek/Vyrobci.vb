@@ -29,7 +29,7 @@ Public Class Vyrobci
         End Get
     End Property
 
-    Default Public Property Vyrobce(ByVal Index As Integer) As strVyrobci
+    Default Public Property Item(ByVal Index As Integer) As strVyrobci
         Get
             Return iVyrobci(Index)
         End Get

@@ -15,6 +15,7 @@ Public Class ctlMinicrossItem
         TxtKod.SetBounds(102, 0, 150, 20)
         TxtNazev.SetBounds(256, 0, 300, 20)
         Controls.AddRange(New Control() {lblKod, TxtKod, TxtNazev})
+        AddHandler TxtKod.KeyDown, AddressOf TxtKod_KeyDown
         Size = New Size(560, 22)
     End Sub
 
@@ -56,5 +57,23 @@ Public Class ctlMinicrossItem
         Finally
             NETCore.Database.Close(cm)
         End Try
+    End Sub
+
+    ''' <summary>Hledani podle kodu dodavatele (Enter v kodu): skupina produktu s timto kodem, -1 zadna.</summary>
+    Public Event OnSearch(ByVal IDSkupina As Integer, ByVal Match As Boolean)
+
+    Private Sub TxtKod_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        Dim cm As New SqlCommand("SELECT TOP 1 p.ID_Parent FROM SYSTEM_Kontakty_Cross c INNER JOIN SKLAD_Produkty p ON p.ID=c.ID_Produkt WHERE c.Cizi_Kod=@K AND c.ID_Kontakt=@D ORDER BY c.ID", NETCore.Database.Connection)
+        Dim IDSkupina As Integer = -1
+        Try
+            cm.Parameters.AddWithValue("@K", Trim(TxtKod.Text))
+            cm.Parameters.AddWithValue("@D", iIDDodavatel)
+            IDSkupina = CInt(Val(cm.ExecuteScalar() & ""))
+            If IDSkupina < 1 Then IDSkupina = -1
+        Finally
+            NETCore.Database.Close(cm)
+        End Try
+        RaiseEvent OnSearch(IDSkupina, IDSkupina > 0)
     End Sub
 End Class

@@ -86,5 +86,7 @@ Public Class AutoFinisher
         Next
         Return dt
     End Function
+    ''' <summary>Polozky objednavek (OrderData) jsou nactene.</summary>
+    Public Event AfterOrderDataLoaded()
 End Class
 End Namespace

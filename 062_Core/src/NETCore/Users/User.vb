@@ -254,6 +254,8 @@ Public Class User
         ''' <summary>Vydane doklady (052 ctlDoklady) a vydejky (052 ctlVydejky).</summary>
         Dobropisy = 16
         SKL_Vydejky = 15
+        ''' <summary>Objednavky u dodavatelu (053).</summary>
+        Objednavky = 17
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -393,6 +395,13 @@ Public Class User
         AllMyClients = Omezene_jen_vlastni
         AllMyClientsThisSklad = Omezeni_vlastni_nebo_sklad
         No = Zakazano
+        ''' <summary>Objednavky (053): vse, vlastni kontakty, stredisko relace s pripojenymi, stredisko
+        ''' uzivatele (s pripojenymi).</summary>
+        All = Plny_pristup
+        MojiKontaktni_Partneri = VlastniKontakty
+        MojeStrediskoAPripojene = VlastniStrediskoAPripojene
+        MojeStredisko_IdentifikacniCisla = VlastniStrediskoUzivatele
+        MojeStrediskoAPripojene_IdentifikacniCisla = VlastniStrediskoUzivateleAPripojene
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

@@ -11,5 +11,17 @@ Public MustInherit Class IxlezaInterface_Objednavky
     ''' <summary>Vydej (realizace) objednavek partnera IDPartner.</summary>
     Public MustOverride Sub UIShowOrderRealization(ByVal IDPartner As Integer)
 
+    ''' <summary>Nova objednavka; partnera vybere uzivatel. Vraci ID objednavky, -1 pri zruseni.</summary>
+    Public MustOverride Function Add() As Integer
+
+    ''' <summary>Nova objednavka partnera IDPartner (provozovna: pro jeji sidlo).</summary>
+    Public MustOverride Function Add(ByVal IDPartner As Integer) As Integer
+
+    ''' <summary>Tisk proformy dodaciho listu k objednavce.</summary>
+    Public MustOverride Sub UIShowProformaDLDialog(ByVal ID As Integer)
+
+    ''' <summary>Informace o nove prijate objednavce z e-shopu.</summary>
+    Public MustOverride Sub UIShowEshopOrderDialog()
+
 End Class
 End Namespace

@@ -1,0 +1,19 @@
+Namespace NETCore.Objednavky.Dodavatele
+''' <summary>
+''' Objednavky u dodavatelu: spolecne cteni drzi Core.Shared.Objednavky.Dodavatele.Objednavka
+''' (038), tato trida je dedi a pridava rozhrani casti Objednavky (SetNew/GetInterface).
+''' </summary>
+Public Class Objednavka
+    Inherits Core.[Shared].Objednavky.Dodavatele.Objednavka
+
+    Private Shared iInterface As IxlezaInterface_Objednavky = Nothing
+
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Objednavky)
+        iInterface = Value
+    End Sub
+
+    Public Shared Function GetInterface() As IxlezaInterface_Objednavky
+        Return iInterface
+    End Function
+End Class
+End Namespace

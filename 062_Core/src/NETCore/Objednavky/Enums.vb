@@ -1,0 +1,11 @@
+Namespace NETCore.Objednavky.Enums
+''' <summary>
+''' Druh objednavky (OBJEDNAVKY.ID_Typ): 1 prijata od odberatele, 2 vydana dodavateli.
+''' </summary>
+Public Enum TypObjednavky
+    _NA = -1
+    Prijata = 1
+    Odberatel = 1
+    Vydana = 2
+End Enum
+End Namespace
