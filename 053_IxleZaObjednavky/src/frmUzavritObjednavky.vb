@@ -34,7 +34,7 @@ Public Class frmUzavritObjednavky
         SystemResources.ResourceManager.RegisterForm(Me)
 
         iIDDodavatel = IDDodavatel
-        Core.NETCore.Strediska.UI.FillListOfStrediska(CboStredisko, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko)
+        Core.NETCore.Strediska.UI.FillListOfStrediska(CboStredisko, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko)
         DT_Vystaveni.Value = Now
         lblDodavatel.Text = Partner.ZkratkaDodavatele(iIDDodavatel) & " - " & Partner.Nazev(iIDDodavatel)
 
@@ -125,7 +125,7 @@ Public Class frmUzavritObjednavky
                            "           PROVOZOVNY_CIS_Sklady SkladZdroj ON SkladZdroj.ID= OBJEDNAVKY.ID_SkladZdroj " & _
                            "WHERE      OBJEDNAVKY.ID_Kontakt=" & iIDDodavatel & _
                                        " AND isnull(Je_Vyrizeno,0)=0 AND Je_Odeslano=1 " & _
-                           vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & IIf(Me.chkVsechnaStrediska.Checked, "", " AND OBJEDNAVKY.ID_Stredisko=" & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko & " ") & " " & _
+                           vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & IIf(Me.chkVsechnaStrediska.Checked, "", " AND OBJEDNAVKY.ID_Stredisko=" & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko & " ") & " " & _
                            vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & IIf(Me.chkPredTerminem.Checked, "", " AND OBJEDNAVKY.Termin <= dateadd(hour,24 - datepart(hour,GetDate()),GetDate()) ") & " " & _
                            vbTab & vbTab & vbTab & vbTab & vbTab & vbTab
             SQLCommand.CommandText = "SELECT * from (" & SQLCommand.CommandText & ") DTBL4 ORDER BY ID Desc "
@@ -160,7 +160,7 @@ Public Class frmUzavritObjednavky
                 e.Cancel = True
                 Me.DialogResult = System.Windows.Forms.DialogResult.None
             Else
-                Dim IDDoklad As Integer = Core.NETCore.Doklady.Prijate.Doklad.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo, Vydane.Enums.Druhy.DlHodnoty, iIDDodavatel, Partner.IDProstrednik(iIDDodavatel), CInt(CboStredisko.SelectedItem.DataValue), TxtCisloDokladu.Text, DT_Vystaveni.Value, DT_Vystaveni.Value, DT_Vystaveni.Value, DT_Vystaveni.Value, ChkCiziMena.Checked, ChkBezDPH.Checked, False, Now.Year, Now.Month, CInt(CboMena1.SelectedItem.DataValue), nm_Kurz.Value, nm_Kurz.Value)
+                Dim IDDoklad As Integer = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Vydane.Enums.Druhy.DlHodnoty, iIDDodavatel, Partner.IDProstrednik(iIDDodavatel), CInt(CboStredisko.SelectedItem.DataValue), TxtCisloDokladu.Text, DT_Vystaveni.Value, DT_Vystaveni.Value, DT_Vystaveni.Value, DT_Vystaveni.Value, ChkCiziMena.Checked, ChkBezDPH.Checked, False, Now.Year, Now.Month, CInt(CboMena1.SelectedItem.DataValue), nm_Kurz.Value, nm_Kurz.Value)
                 ImportObjednavky(IDDoklad)
                 Core.NETCore.Doklady.Prijate.Doklad.PrepocetCastek(IDDoklad)
                 Core.NETCore.Doklady.UniversalController.Open(IDDoklad)
@@ -261,7 +261,7 @@ Public Class frmUzavritObjednavky
     Private Sub GetKurzy()
         Try
             If DT_Vystaveni.Value IsNot Nothing Then
-                nm_Kurz.Value = GetExchnageRate2(ExchangeRates.UsingTypes.dphMain, CType(CboMena1.SelectedItem.DataValue, Integer), DT_Vystaveni.Value, iIDDodavatel).exRate
+                nm_Kurz.Value = GetExchnageRate2(UsingTypes.dphMain, CType(CboMena1.SelectedItem.DataValue, Integer), DT_Vystaveni.Value, iIDDodavatel).exRate
             End If
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
@@ -345,14 +345,14 @@ Public Class frmUzavritObjednavky
                     CenaCelkemBezDPH /= PriceListItem.UnitPerPackage
                 End If
 
-                IDPolDL = Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDDoklad, Prijate.Enums.TypZobrazeniPolozek.NotDefined, ChkBezDPH.Checked, nm_Kurz.Value, Unit, IDGroup, IDGroupCode, Name, "", CenaBezDPH, CenaCelkemBezDPH, 0, 0, 0, "", True)
+                IDPolDL = Prijate.Doklad.CreateItem(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDDoklad, Prijate.Enums.TypZobrazeniPolozek.NotDefined, ChkBezDPH.Checked, nm_Kurz.Value, Unit, IDGroup, IDGroupCode, Name, "", CenaBezDPH, CenaCelkemBezDPH, 0, 0, 0, "", True)
                 'Navazane polozky
                 If IDPolDL > 0 And chkPriplatky.Checked = True Then
                     Dim IDPridatProdukt As Integer = Produkt.GetID(IDGroup, iIDDodavatel, False)
                     If IDPridatProdukt > 0 Then
                         Dim Navazane As SortedList(Of Integer, Produkt.ChainedItem) = Produkt.ChainedItems(IDPridatProdukt, True, -1, False)
                         For Each pol As Produkt.ChainedItem In Navazane.Values
-                            Dim IDPolDL2 As Integer = Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDDoklad, Prijate.Enums.TypZobrazeniPolozek.NotDefined, ChkBezDPH.Checked, nm_Kurz.Value, Unit, pol.IDProdukt, "", "", "", pol.Cena / nm_Kurz.Value, (pol.Cena / nm_Kurz.Value) * Unit, 0, 0, 0, "", True)
+                            Dim IDPolDL2 As Integer = Prijate.Doklad.CreateItem(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDDoklad, Prijate.Enums.TypZobrazeniPolozek.NotDefined, ChkBezDPH.Checked, nm_Kurz.Value, Unit, pol.IDProdukt, "", "", "", pol.Cena / nm_Kurz.Value, (pol.Cena / nm_Kurz.Value) * Unit, 0, 0, 0, "", True)
                         Next
                     End If
                 End If

@@ -48,6 +48,8 @@ Public Class ExchangeRates
         ' The contracts' items (048): a contract's document and its foreign-currency payments.
         UkoncenyDoklad = Agreement
         Zahraniční_platby = Payment
+        ' The rate of a supplier's delivery note that closes orders (053 frmUzavritObjednavky).
+        dphMain = BuyInvoice
     End Enum
 
     ''' <summary>

@@ -43,5 +43,6 @@ Partial Public Class CoreOld
         cso_Ascending = Ascending
         ssByName = Ascending
         sort_desc = Descending
+        ASC1 = Ascending
     End Enum
 End Class

@@ -14,11 +14,13 @@ Public Class Minicross
         Public Prefix As String
         ''' <summary>Cislo, pod nimz kartu vede dodavatel (jako Kod).</summary>
         Public CisloDodavatele As String
+        ''' <summary>Kusu v baleni dodavatele (SYSTEM_Kontakty_Cross.UnitPerPackage); 0 nezadano.</summary>
+        Public UnitPerPackage As Double
     End Structure
 
     Private Shared Function Nacti(ByVal Where As String, ByVal ParamArray Hodnoty() As Object) As MinicrossItem
         Dim r As New MinicrossItem With {.ID = -1, .IDDodavatel = -1, .IDProdukt = -1}
-        Dim cm As New SqlCommand("SELECT TOP 1 ID, ID_Kontakt, ID_Produkt, Cizi_Kod, Znacka, Prefix FROM SYSTEM_Kontakty_Cross WHERE " & Where & " ORDER BY ID", Database.Connection)
+        Dim cm As New SqlCommand("SELECT TOP 1 ID, ID_Kontakt, ID_Produkt, Cizi_Kod, Znacka, Prefix, UnitPerPackage FROM SYSTEM_Kontakty_Cross WHERE " & Where & " ORDER BY ID", Database.Connection)
         Dim rd As SqlDataReader = Nothing
         Try
             For i As Integer = 0 To Hodnoty.Length - 1
@@ -33,6 +35,7 @@ Public Class Minicross
                 r.Kod = rd("Cizi_Kod") & ""
                 r.Znacka = rd("Znacka") & ""
                 r.Prefix = rd("Prefix") & ""
+                r.UnitPerPackage = Val(rd("UnitPerPackage") & "")
             End If
         Finally
             Database.Close(rd, cm)

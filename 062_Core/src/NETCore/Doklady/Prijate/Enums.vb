@@ -15,6 +15,7 @@ Namespace NETCore.Doklady.Prijate.Enums
         Vse = 0
         Zbozi = 1
         PolozkaSkladova = Zbozi
+        NotDefined = Vse
     End Enum
 
 End Namespace

@@ -40,6 +40,8 @@ Namespace NETCore.Doklady.Vydane.Enums
         Dobropisovy = 8
         Dobropis_Vydany = 8
         Prijata_faktura = 1
+        ''' <summary>Hodnotovy dodaci list od dodavatele (053 uzavreni objednavek).</summary>
+        DlHodnoty = DodaciList
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
