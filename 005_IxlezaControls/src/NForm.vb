@@ -9,6 +9,7 @@ Public Class NForm
         Accept = _ConfirmDialog
         Valid = _ConfirmDialog
         Close = 2
+        Disabled = _none
     End Enum
 
 #Region "Local Variables"

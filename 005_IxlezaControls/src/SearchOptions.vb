@@ -70,4 +70,5 @@ Public Enum SearchOptions
     ' Full-like search of 039's asset list: the stored value contains the entered value.
     Fulllike = Contains
     BeginsWith = StartWith
+    AnyWord = Contains
 End Enum

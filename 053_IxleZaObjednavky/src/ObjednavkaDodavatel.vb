@@ -128,7 +128,7 @@ Public Class ObjednavkaDodavatel
                     Me.ChkOdeslano.Checked = False
                 End If
 
-                Ciselniky.Ciselnik.FillList(EnumCiselniky.ptk_ZpusobOdeslani, Me.CboZpusobOdeslani, 1, Val(dr.Item("ID_OdeslaniZpusob") & ""), True, " ")
+                NETCore.Ciselniky.Ciselnik.FillList(EnumCiselniky.ptk_ZpusobOdeslani, Me.CboZpusobOdeslani, 1, Val(dr.Item("ID_OdeslaniZpusob") & ""), True, " ")
 
                 Me.DT_Odeslani.Value = dr.Item("Datum_Odeslani")
 
@@ -138,11 +138,11 @@ Public Class ObjednavkaDodavatel
                     Me.Chk_Closed.Checked = False
                 End If
 
-                Ciselniky.Ciselnik.FillList(EnumCiselniky.ptk_MenyHranice, Me.CboMena, 2, Val(dr.Item("ID_MenaCizi") & ""), False, " ")
+                NETCore.Ciselniky.Ciselnik.FillList(EnumCiselniky.ptk_MenyHranice, Me.CboMena, 2, Val(dr.Item("ID_MenaCizi") & ""), False, " ")
                 Me.nm_Kurz.Value = cSysnum(dr.Item("Kurz") & "")
                 Me.nmCastkaCizi.Value = cSysnum(dr.Item("Castka_Cizi") & "")
                 Me.nmCastkaNase.Value = cSysnum(dr.Item("Castka") & "")
-                Me.LblMenaNase.Text = Ciselniky.Ciselnik.GetItem(Setting.SettingForMenaKurz.HlavniObchodniMena, 2)
+                Me.LblMenaNase.Text = NETCore.Ciselniky.Ciselnik.GetItem(Setting.SettingForMenaKurz.HlavniObchodniMena, 2)
 
                 Me.chkBO.Checked = IIf(Val(dr.Item("SupplierHoldBO") & "") = 1, True, False)
 
@@ -450,7 +450,7 @@ Public Class ObjednavkaDodavatel
     End Sub
 
     Private Sub btnSendEDI_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSendEDI.Click
-        EDI.EDIOnline.GetInterface.OnlineExportOrder(Me, Me.ID, Me.ctlPartner1.IDKontakt)
+        NETCore.EDI.EDIOnline.GetInterface.OnlineExportOrder(Me, Me.ID, Me.ctlPartner1.IDKontakt)
     End Sub
 
     Private Sub GetEDIInfo()

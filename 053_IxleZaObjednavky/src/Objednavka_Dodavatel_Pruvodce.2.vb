@@ -373,4 +373,138 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
         Next
     End Function
 
+
+    ''' <summary>
+    ''' Polozka objednavky IDObj: produkt ID_Produkt dodavatele pruvodce (jeho skupina), skladova
+    ''' karta IDZboziKarta, Mnozstvi kusu.
+    ''' </summary>
+    Private Sub AddPolozka(ByVal IDObj As Integer, ByVal ID_Produkt As Integer, ByVal IDZboziKarta As Integer, ByVal Mnozstvi As Double)
+        NETCore.Objednavky.Dodavatele.Objednavka.CreateItem(AX_Zakaznik1.IDKontakt, IDObj, NETCore.Produkty.Produkt.IDSkupina(ID_Produkt), IDZboziKarta, Mnozstvi)
+    End Sub
+
+    ''' <summary>
+    ''' Prevezme do objednavky IDObj otevrene polozky objednavek odberatelu (ID_Typ 1) strediska
+    ''' objednavek, jejichz zbozi vede dodavatel pruvodce: zbyvajici mnozstvi (s volbou Neobjednane
+    ''' jen dosud neobjednanou cast) a vazbu polozky na polozku odberatele. S PodleSkupiny jen
+    ''' odberatele skupiny objednavek Skupina.
+    ''' </summary>
+    Private Sub Import_Zakaznici(ByVal IDObj As Integer, ByVal PodleSkupiny As Boolean, ByVal Skupina As String)
+        Dim Polozky As New DataTable
+        Dim da As New SqlClient.SqlDataAdapter(
+            "SELECT P.ID, S.ID_Parent AS ID_Skupina, isnull(P.Mnozstvi,0)-isnull(P.Mnozstvi_Dodano,0)-isnull(P.Mnozstvi_Zruseno,0)" &
+            " - CASE WHEN @Neobjednane=1 THEN isnull((SELECT sum(isnull(V.Mnozstvi,0)) FROM OBJEDNAVKY_Polozky_Vazby V WHERE V.ID_PolozkaOdberatele=P.ID),0) ELSE 0 END AS Zbyva" &
+            " FROM OBJEDNAVKY_Polozky P JOIN OBJEDNAVKY O ON O.ID=P.ID_Objednavka JOIN SKLAD_Produkty S ON S.ID=P.ID_Produkt" &
+            " LEFT JOIN SYSTEM_Kontakty K ON K.ID=O.ID_Kontakt" &
+            " WHERE O.ID_Typ=1 AND isnull(O.Je_Vyrizeno,0)=0 AND O.ID_Stredisko=@Stredisko" &
+            " AND EXISTS (SELECT 1 FROM SKLAD_Produkty D WHERE D.ID_Parent=S.ID_Parent AND D.ID_Dodavatel=@Dodavatel)" &
+            " AND (@PodleSkupiny=0 OR isnull(K.Objednavky_Skupina,'')=@Skupina) ORDER BY O.Datum, P.ID", NETCore.Database.Connection)
+        Try
+            da.SelectCommand.Parameters.AddWithValue("@Neobjednane", If(OptObjOdber_Neobjednane.Checked, 1, 0))
+            da.SelectCommand.Parameters.AddWithValue("@Stredisko", CInt(Val(cboStrediskoObjednavek.Value & "")))
+            da.SelectCommand.Parameters.AddWithValue("@Dodavatel", AX_Zakaznik1.IDKontakt)
+            da.SelectCommand.Parameters.AddWithValue("@PodleSkupiny", If(PodleSkupiny, 1, 0))
+            da.SelectCommand.Parameters.AddWithValue("@Skupina", If(Skupina, ""))
+            da.Fill(Polozky)
+        Finally
+            NETCore.Database.Close(da)
+        End Try
+        Dim Hotovo As Integer = 0
+        For Each r As DataRow In Polozky.Rows
+            Hotovo += 1
+            lblImportInfo_2.Text = "Zpracování objednávek odběratelů (položka " & Hotovo & " z " & Polozky.Rows.Count & ")"
+            UltraProgressBar2.Maximum = Math.Max(Polozky.Rows.Count, 1)
+            UltraProgressBar2.Value = Hotovo
+            Windows.Forms.Application.DoEvents()
+            Dim Zbyva As Double = CDbl(r("Zbyva"))
+            If Zbyva <= 0 Then Continue For
+            Dim IDPolozka As Integer = NETCore.Objednavky.Dodavatele.Objednavka.CreateItem(AX_Zakaznik1.IDKontakt, IDObj, CInt(r("ID_Skupina")), -1, Zbyva)
+            Dim cm As New SqlClient.SqlCommand("INSERT INTO OBJEDNAVKY_Polozky_Vazby (ID_Polozka, ID_PolozkaOdberatele, Mnozstvi, ID_Pripad) VALUES (@P, @O, @M, -1)", NETCore.Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@P", IDPolozka)
+                cm.Parameters.AddWithValue("@O", r("ID"))
+                cm.Parameters.AddWithValue("@M", Zbyva)
+                cm.ExecuteNonQuery()
+            Finally
+                NETCore.Database.Close(cm)
+            End Try
+            NETCore.Objednavky.Dodavatele.Polozka.UpdateCustomerOrders(IDPolozka)
+        Next
+        lblImportInfo_2.Text = "Zpracování objednávek odběratelů je hotovo."
+    End Sub
+
+    ''' <summary>
+    ''' Rozdilova objednavka: od polozek objednavky IDObj odecte, co uz objednavaji zaskrtnute
+    ''' otevrene objednavky dodavatele (chkRozdilovaObjednavka) a co je na zaskrtnutych prijatych
+    ''' dokladech dosud nenaskladnene (chkRozdilovaObjednavkaDoklady), po skupinach zbozi; polozka
+    ''' bez zbyvajiciho mnozstvi se smaze.
+    ''' </summary>
+    Private Sub KontrolaRozdiloveObjednavky_Sklad(ByVal IDObj As Integer)
+        Dim Odecet As New Dictionary(Of Integer, Double)
+        Dim Pridat = Sub(Sql As String, ID As Integer)
+                         Dim cm As New SqlClient.SqlCommand(Sql, NETCore.Database.Connection)
+                         Dim rd As SqlClient.SqlDataReader = Nothing
+                         Try
+                             cm.Parameters.AddWithValue("@ID", ID)
+                             rd = cm.ExecuteReader
+                             While rd.Read
+                                 Dim G As Integer = CInt(Val(rd(0) & ""))
+                                 Odecet(G) = If(Odecet.ContainsKey(G), Odecet(G), 0) + Val(rd(1) & "")
+                             End While
+                         Finally
+                             NETCore.Database.Close(rd, cm)
+                         End Try
+                     End Sub
+        If chkRozdilovaObjednavka.Checked Then
+            For Each Itm As Infragistics.Win.UltraWinListView.UltraListViewItem In lstObjednavkyOdecet.CheckedItems
+                Pridat("SELECT S.ID_Parent, sum(isnull(P.Mnozstvi,0)-isnull(P.Mnozstvi_Dodano,0)-isnull(P.Mnozstvi_Zruseno,0)) FROM OBJEDNAVKY_Polozky P JOIN SKLAD_Produkty S ON S.ID=P.ID_Produkt WHERE P.ID_Objednavka=@ID GROUP BY S.ID_Parent", CInt(Val(Itm.Key)))
+            Next
+        End If
+        If chkRozdilovaObjednavkaDoklady.Checked Then
+            For Each Itm As ListViewItem In lstDoklady.CheckedItems
+                Pridat("SELECT S.ID_Parent, sum(isnull(P.Mnozstvi_Prijem,0)) FROM DOKLADY_Polozky P JOIN SKLAD_Produkty S ON S.ID=P.ID_Produkt WHERE P.ID_Doklad=@ID AND isnull(P.PrijmutoNaSklad,0)=0 GROUP BY S.ID_Parent", CInt(Itm.Tag))
+            Next
+        End If
+        Dim Polozky As New DataTable
+        Dim da As New SqlClient.SqlDataAdapter("SELECT P.ID, S.ID_Parent, isnull(P.Mnozstvi,0) AS Mnozstvi FROM OBJEDNAVKY_Polozky P JOIN SKLAD_Produkty S ON S.ID=P.ID_Produkt WHERE P.ID_Objednavka=@ID", NETCore.Database.Connection)
+        Try
+            da.SelectCommand.Parameters.AddWithValue("@ID", IDObj)
+            da.Fill(Polozky)
+        Finally
+            NETCore.Database.Close(da)
+        End Try
+        Dim Hotovo As Integer = 0
+        For Each r As DataRow In Polozky.Rows
+            Hotovo += 1
+            UltraProgressBar3.Maximum = Math.Max(Polozky.Rows.Count, 1)
+            UltraProgressBar3.Value = Hotovo
+            Dim G As Integer = CInt(Val(r("ID_Parent") & ""))
+            If Not Odecet.ContainsKey(G) OrElse Odecet(G) <= 0 Then Continue For
+            Dim Odecist As Double = Math.Min(Odecet(G), CDbl(r("Mnozstvi")))
+            Odecet(G) -= Odecist
+            If CDbl(r("Mnozstvi")) - Odecist <= 0 Then
+                NETCore.Objednavky.Dodavatele.Polozka.Delete(CInt(r("ID")))
+            Else
+                Dim cm As New SqlClient.SqlCommand("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi=Mnozstvi-@M, Cena_Celkem_PoSleve=Cena_MJ_PoSleve*(Mnozstvi-@M) WHERE ID=@ID", NETCore.Database.Connection)
+                Try
+                    cm.Parameters.AddWithValue("@M", Odecist)
+                    cm.Parameters.AddWithValue("@ID", r("ID"))
+                    cm.ExecuteNonQuery()
+                Finally
+                    NETCore.Database.Close(cm)
+                End Try
+            End If
+        Next
+        lblImportInfo_3.Text = "Zpracování rozdílové objednávky je hotovo."
+    End Sub
+
+    ''' <summary>Pruvodce zacina na prvni mape s tlacitky podle voleb.</summary>
+    Private Sub Objednavka_Dodavatel_Pruvodce_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        UltraTabControl1.Tabs(0).Selected = True
+        SetTlacitka()
+    End Sub
+
+    ''' <summary>Po navratu do pruvodce se tlacitka srovnaji s volbami.</summary>
+    Private Sub Objednavka_Dodavatel_Pruvodce_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        SetTlacitka()
+    End Sub
 End Class

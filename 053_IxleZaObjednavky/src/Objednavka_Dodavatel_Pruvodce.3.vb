@@ -202,7 +202,7 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
         Try
             ' Refills the currency list for the new supplier, using the currency of its price
             ' list. The supplier rate is then taken for whatever currency ends up selected.
-            Ciselniky.Ciselnik.FillList(19, CboMena, 2, Core.NETCore.Partneri.Partner.IDCurrencyPriceList(AX_Zakaznik1.IDKontakt), False, " ")
+            NETCore.Ciselniky.Ciselnik.FillList(19, CboMena, 2, Core.NETCore.Partneri.Partner.IDCurrencyPriceList(AX_Zakaznik1.IDKontakt), False, " ")
             'nast kurz
             nm_Kurz.Value = ExchangeRates.GetExchnageRate2(ExchangeRates.UsingTypes.Dodavatel, CInt(CboMena.SelectedItem.DataValue), AX_Zakaznik1.IDKontakt).exRate
         Catch ex As Exception
@@ -263,7 +263,7 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
                 I.SubItems(4).Value = Trim(objednavkyReader("Skupina_Objednavek") & "")
                 ' Orders dated today go to group "1H" and all others to "OLD". A NULL Datum makes
                 ' CDate throw, and the loop ends in the Catch with the list partly filled.
-                If Year(CDate(objednavkyReader("Datum"))) = Now.Year And Month(CDate(objednavkyReader("Datum"))) = Now.Month And Day(CDate(objednavkyReader("Datum"))) = Now.Day Then
+                If Year(CDate(objednavkyReader("Datum"))) = Now.Year And Month(CDate(objednavkyReader("Datum"))) = Now.Month And DateAndTime.Day(CDate(objednavkyReader("Datum"))) = Now.Day Then
                     I.Group = lstObjednavkyOdecet.Groups("1H")
                 Else
                     I.Group = lstObjednavkyOdecet.Groups("OLD")

@@ -150,7 +150,7 @@ Public Class PCLObjednavkyDodavatele
     ''' cancelling leaves nothing behind.
     ''' </summary>
     Public Overrides Function UIShowFastOrder(Parent As IForm, GroupIDs As List(Of Integer)) As Integer
-        Dim IDDodavatel As Integer = Core.NETCore.Produkty.UI.GetNew.VyberDodavatele
+        Dim IDDodavatel As Integer = Core.NETCore.Produkty.UI.GetNew.VyberDodavatele("")
         ' A supplier ID of 0 or less means the selection was cancelled.
         If IDDodavatel > 0 Then
             Dim IDCurrencyPriceList As Integer = Core.NETCore.Partneri.Partner.IDCurrencyPriceList(IDDodavatel)

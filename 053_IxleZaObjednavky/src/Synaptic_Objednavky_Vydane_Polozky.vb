@@ -424,7 +424,7 @@ Public Class Synaptic_Objednavky_Vydane_Polozky
             Case io_TypPolozky.io_Zbozi
                 ' The ID is taken before the dialog opens so the grid can refresh exactly that row
                 ' afterwards. On Cancel the ID is used nowhere.
-                Dim NewID As Integer = Database.NewID("OBJEDNAVKY_Polozky")
+                Dim NewID As Integer = Core.NETCore.Database.NewID("OBJEDNAVKY_Polozky")
                 Dim DlgForm As New Polozka_Zbozi(NewID, iIDObjednavka, iIDDodavatel, True, iIDMena, iIDMenaCizi, iKurz, -1)
                 Dim DlgResult As DialogResult = System.Windows.Forms.DialogResult.None
                 DlgResult = DlgForm.ShowDialog
@@ -444,7 +444,7 @@ Public Class Synaptic_Objednavky_Vydane_Polozky
                 End If
 
             Case io_TypPolozky.io_Jina
-                Dim NewID As Integer = Database.NewID("OBJEDNAVKY_Polozky")
+                Dim NewID As Integer = Core.NETCore.Database.NewID("OBJEDNAVKY_Polozky")
                 Dim DlgForm As New Polozka_Jine(NewID, iIDObjednavka, iIDDodavatel, True, iIDMena, iIDMenaCizi, iKurz)
                 Dim DlgResult As DialogResult = System.Windows.Forms.DialogResult.None
                 DlgResult = DlgForm.ShowDialog

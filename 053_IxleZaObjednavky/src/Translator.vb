@@ -1139,4 +1139,12 @@ Public Class Translator
   Next
  End Sub
 
+
+ ''' <summary>
+ ''' Text Text v aktivnim jazyce (slovnik TSaver), jak ho cast vklada do dotazu (napr. zkratku merne
+ ''' jednotky).
+ ''' </summary>
+ Public Shared Function Ctext(ByVal Text As String) As String
+  Return Ixleza.Controls.TSaver.TranslateObject(Text)
+ End Function
 End Class

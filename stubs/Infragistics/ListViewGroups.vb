@@ -10,10 +10,25 @@ Namespace Infragistics.Win.UltraWinListView
         Friend Sub New(key As String, text As String)
             Shown = New ListViewGroup(key, text) With {.Name = key}
         End Sub
-        Public ReadOnly Property Key As String
+        Public Property Key As String
             Get
                 Return Shown.Name
             End Get
+            Set(value As String)
+                Shown.Name = value
+            End Set
+        End Property
+        ' A group that the designer makes and the list's Groups.AddRange adds.
+        Public Sub New()
+            Shown = New ListViewGroup()
+        End Sub
+        Public Property Text As String
+            Get
+                Return Shown.Header
+            End Get
+            Set(value As String)
+                Shown.Header = value
+            End Set
         End Property
         ' The list's items in this group.
         Public ReadOnly Property Items As List(Of UltraListViewItem)
@@ -49,6 +64,13 @@ Namespace Infragistics.Win.UltraWinListView
         Public Overloads Function Exists(key As String) As Boolean
             Return Item(key) IsNot Nothing
         End Function
+        Public Overloads Sub AddRange(groups As UltraListViewGroup())
+            For Each g In groups
+                MyBase.Add(g)
+                Owner.Groups.Add(g.Shown)
+            Next
+            Owner.ShowGroups = True
+        End Sub
     End Class
 
     Partial Public Class UltraListView
@@ -96,6 +118,7 @@ Namespace Infragistics.Win.UltraWinListView
     Partial Public Class ViewSettingsDetails
         Public Property ColumnHeaderAppearance As New Appearance
         Public Property ColumnHeaderBorderStyle As UIElementBorderStyle
+        Public Property AllowColumnMoving As Boolean = True
     End Class
 
 End Namespace

@@ -612,6 +612,7 @@ Namespace Infragistics.Win.UltraWinListView
     Public Class UltraListViewMainColumn : Inherits UltraListViewColumnBase
         Public Property AllowSorting As DefaultableBoolean
         Public Property ItemAppearance As New Appearance
+        Public Property ShowSortIndicators As DefaultableBoolean
     End Class
     Public Class UltraListViewSubItemColumn : Inherits UltraListViewColumnBase
         Public Property VisibleInTilesView As DefaultableBoolean
@@ -765,6 +766,10 @@ Namespace Infragistics.Win.UltraWinListView
         Public Function Add(item As UltraListViewItem) As UltraListViewItem
             _base.Add(item)
             Return item
+        End Function
+        ''' <summary>An item with this key (its text until Value is set).</summary>
+        Public Function Add(key As String) As UltraListViewItem
+            Return Add(New UltraListViewItem(key))
         End Function
         Public Sub AddRange(items As UltraListViewItem())
             _base.AddRange(items)

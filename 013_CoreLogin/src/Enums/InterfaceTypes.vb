@@ -7,5 +7,7 @@ Public Enum InterfaceTypes
     WinForms = 1
     Server = 3
     StandardV9 = 102
+    ''' <summary>Okenni rozhrani (jak ho jmenuji objednavky, 053).</summary>
+    GUI = Standard
 End Enum
 End Namespace

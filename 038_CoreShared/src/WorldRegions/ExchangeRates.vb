@@ -50,6 +50,12 @@ Public Class ExchangeRates
         Zahraniční_platby = Payment
         ' The rate of a supplier's delivery note that closes orders (053 frmUzavritObjednavky).
         dphMain = BuyInvoice
+        ' Supplier orders (053): the rate of the supplier's price-list currency.
+        Orders = BuyPriceCalculation
+        Dodavatel = BuyPriceCalculation
+        SelectedPartner = BuyPriceCalculation
+        MenaIS = BuyPriceCalculation
+        Buy = BuyPriceCalculation
     End Enum
 
     ''' <summary>
@@ -1084,6 +1090,10 @@ No_Rate:
 #End Region
 
 
+    ''' <summary>Uses the current moment and no particular customer.</summary>
+    Public Shared Function GetExchnageRate2(ByVal Type As UsingTypes, ByVal IDCurrency As Integer) As ExchnageRate
+        Return GetExchnageRate2(Type, IDCurrency, -1)
+    End Function
 End Class
 
 

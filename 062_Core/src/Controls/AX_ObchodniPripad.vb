@@ -13,6 +13,7 @@ Public Class AX_ObchodniPripad
         Full = 2
         Popup = 3
         LabeButtons = 4
+        OnlyButtons = LabeButtons
     End Enum
 
     Friend WithEvents LblPripad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

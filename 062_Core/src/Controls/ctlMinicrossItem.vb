@@ -76,4 +76,21 @@ Public Class ctlMinicrossItem
         End Try
         RaiseEvent OnSearch(IDSkupina, IDSkupina > 0)
     End Sub
+
+    ''' <summary>Skupina zbozi polozky (pro hledani kodu dodavatele).</summary>
+    Public Property IDSkupina As Integer = -1
+    Public Property Znacka As String = ""
+    Public Property Prefix As String = ""
+    Public Property ViewAddButton As Boolean
+    Public Property ViewEditButton As Boolean
+    Public Property ViewFindButton As Boolean
+    Public Property isReadOnly As Boolean
+        Get
+            Return TxtKod.ReadOnly
+        End Get
+        Set(ByVal value As Boolean)
+            TxtKod.ReadOnly = value
+            TxtNazev.ReadOnly = value
+        End Set
+    End Property
 End Class

@@ -105,4 +105,13 @@ Public Class ctlProductGroup
         If e.KeyCode = Keys.Enter Then Hledat()
     End Sub
 
+
+    ''' <summary>Zrusi vyber skupiny (kod i ID) a ohlasi to jako OnIDCahnge(-1).</summary>
+    Public Sub Delete()
+        IDSkupina = -1
+        iIDPodprodukt = -1
+        TxtKod.Text = ""
+        LblNazev.Text = ""
+        RaiseEvent OnIDCahnge(-1)
+    End Sub
 End Class

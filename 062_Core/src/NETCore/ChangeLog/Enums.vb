@@ -17,5 +17,7 @@ Public Enum RecordTypes
     VydejkaPolozka = 5
     ''' <summary>Pokladni doklad (SYSTEM_ChangeLog.RecordType 17).</summary>
     PokladniDoklad = 17
+    ''' <summary>Objednavka u dodavatele (053).</summary>
+    Objednavka_Dodavatel = 20
 End Enum
 End Namespace

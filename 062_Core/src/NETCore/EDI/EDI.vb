@@ -13,7 +13,7 @@ Public Class EDIAutomaterUI
 End Class
 
 ''' <summary>On-line EDI sluzby dodavatelu (Dodavatel.EDISupplierWSType).</summary>
-Public Class EDIOnline
+Partial Public Class EDIOnline
     Public Enum EdiWSTypes
         None = 0
         Ixleza_Web2_ws = 1

@@ -5,5 +5,7 @@ Namespace NETCore.Manager
 Public Interface IxlezaInterface_Manager
     ''' <summary>Prida skupinu zbozi do kosiku aktualniho zakaznika.</summary>
     Sub AddItemByGroup(ByVal IDSkupina As Integer)
+    ''' <summary>Prida produkt do kosiku aktualniho zakaznika.</summary>
+    Sub AddItemByProduct(ByVal IDProdukt As Integer)
 End Interface
 End Namespace

@@ -14,5 +14,10 @@ Partial Public Class Produkt
             Return r
         End Get
     End Property
+
+    ''' <summary>Produkt dodavatele IDDodavatel ve skupine IDSkupina; zalozi se, neni-li.</summary>
+    Public Shared Overloads Function GetID(ByVal IDSkupina As Integer, ByVal IDDodavatel As Integer) As Integer
+        Return GetID(IDSkupina, IDDodavatel, True)
+    End Function
 End Class
 End Namespace

@@ -65,5 +65,12 @@ Public Class Stredisko
             Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>Nazev strediska (bez cisla).</summary>
+    Public Shared ReadOnly Property Nazev(ByVal ID As Integer) As String
+        Get
+            Return Nazev(ID, False)
+        End Get
+    End Property
 End Class
 End Namespace

@@ -52,5 +52,7 @@ Public Enum AttachDocType
     Reklamace = 27
     ZpetnyList = 28
     adt_Vraceny_polozka = 29
+    ''' <summary>Objednavka u dodavatele (053).</summary>
+    IO_Suppliers = 30
 End Enum
 End Namespace

@@ -4,5 +4,6 @@ Public Enum RecordChangeTypes
     Created = 1
     Changed = 2
     Deleted = 3
+    Delete = Deleted
 End Enum
 End Namespace

@@ -34,5 +34,7 @@ Public Enum DocumentType
     ''' <summary>Reklamace a zpetne listy (027).</summary>
     Reklamace = 270001
     ZpetnyList = 270002
+    ''' <summary>Objednavky u dodavatelu (053).</summary>
+    IO_Suppliers = 530001
 End Enum
 End Namespace

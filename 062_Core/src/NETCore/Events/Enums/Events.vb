@@ -41,5 +41,7 @@ Public Enum Events
     TaskAdd = 4611
     TaskEdit = 4612
     TaskDelete = 4613
+    ''' <summary>Pruvodce objednavkami u dodavatelu zalozil objednavky skupin odberatelu (053).</summary>
+    Vizualizace_Pruvodce = 5301
 End Enum
 End Namespace

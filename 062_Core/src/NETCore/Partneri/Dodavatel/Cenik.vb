@@ -45,6 +45,22 @@ Public Class Cenik
         End Try
     End Sub
 
+
+    ''' <summary>
+    ''' Cena zbozi skupiny IDSkupina v ceniku dodavatele IDDodavatel (pres jeho minicross kod);
+    ''' 0, kdyz ji cenik nema.
+    ''' </summary>
+    Public Shared Function Cena(ByVal IDSkupina As Integer, ByVal IDDodavatel As Integer) As Double
+        Dim cm As New SqlCommand("SELECT TOP 1 C.Cena FROM SYSTEM_Kontakty_Cenik C JOIN SYSTEM_Kontakty_Cross X ON X.ID_Kontakt=C.ID_Kontakt AND X.Cizi_Kod=C.Cizi_Kod " &
+                                 "JOIN SKLAD_Produkty P ON P.ID=X.ID_Produkt WHERE C.ID_Kontakt=@D AND (P.ID_Parent=@G OR P.ID=@G) ORDER BY C.Cena", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@D", IDDodavatel)
+            cm.Parameters.AddWithValue("@G", IDSkupina)
+            Return Val(cm.ExecuteScalar() & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 
 Public Class CenikEP
