@@ -12,10 +12,10 @@ Public Class ctlObjednavkyDodavatelByItems
     End Sub
 
     Public Sub Nacist()
-        Grd.LoadData("SELECT OBJEDNAVKY_Polozky.ID, OBJEDNAVKY.Cislo_Objednavky, OBJEDNAVKY.Datum, KONTAKTY.Nazev AS Dodavatel, " &
+        Grd.LoadData("SELECT OBJEDNAVKY_Polozky.ID, OBJEDNAVKY.Cislo_Objednavky, OBJEDNAVKY.Datum, V_KONTAKTY_NAZEV.Nazev AS Dodavatel, " &
                      "OBJEDNAVKY_Polozky.Produkt_Text, OBJEDNAVKY_Polozky.Mnozstvi, isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano, 0) AS Dodano " &
                      "FROM OBJEDNAVKY_Polozky INNER JOIN OBJEDNAVKY ON OBJEDNAVKY.ID = OBJEDNAVKY_Polozky.ID_Objednavka " &
-                     "LEFT JOIN KONTAKTY ON KONTAKTY.ID = OBJEDNAVKY.ID_Kontakt " &
+                     "LEFT JOIN V_KONTAKTY_NAZEV ON V_KONTAKTY_NAZEV.ID = OBJEDNAVKY.ID_Kontakt " &
                      "WHERE OBJEDNAVKY.ID_Typ = 2 AND OBJEDNAVKY.ID_Stredisko = " & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko &
                      " AND isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano, 0) < OBJEDNAVKY_Polozky.Mnozstvi ORDER BY OBJEDNAVKY.Datum, OBJEDNAVKY_Polozky.ID")
     End Sub

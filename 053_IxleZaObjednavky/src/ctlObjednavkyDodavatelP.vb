@@ -12,10 +12,10 @@ Public Class ctlObjednavkyDodavatelP
     End Sub
 
     Public Sub Nacist()
-        Grd.LoadData("SELECT OBJEDNAVKY_Polozky.ID, OBJEDNAVKY.Cislo_Objednavky, OBJEDNAVKY.Datum, KONTAKTY.Nazev AS Dodavatel, " &
+        Grd.LoadData("SELECT OBJEDNAVKY_Polozky.ID, OBJEDNAVKY.Cislo_Objednavky, OBJEDNAVKY.Datum, V_KONTAKTY_NAZEV.Nazev AS Dodavatel, " &
                      "OBJEDNAVKY_Polozky.Produkt_Text, OBJEDNAVKY_Polozky.Mnozstvi, OBJEDNAVKY_Polozky.Cena_MJ " &
                      "FROM OBJEDNAVKY_Polozky INNER JOIN OBJEDNAVKY ON OBJEDNAVKY.ID = OBJEDNAVKY_Polozky.ID_Objednavka " &
-                     "LEFT JOIN KONTAKTY ON KONTAKTY.ID = OBJEDNAVKY.ID_Kontakt " &
+                     "LEFT JOIN V_KONTAKTY_NAZEV ON V_KONTAKTY_NAZEV.ID = OBJEDNAVKY.ID_Kontakt " &
                      "WHERE OBJEDNAVKY.ID_Typ = 2 AND OBJEDNAVKY.ID_Stredisko = " & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko &
                      " ORDER BY OBJEDNAVKY.Datum DESC, OBJEDNAVKY_Polozky.ID")
     End Sub

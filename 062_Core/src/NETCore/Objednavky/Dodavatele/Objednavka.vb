@@ -26,7 +26,7 @@ Public Class Objednavka
         End Set
     End Property
 
-    ''' <summary>Objednavka je odeslana dodavateli (OBJEDNAVKY.Je_Odeslano; pri odeslani i Odeslani_Datum, neni-li).</summary>
+    ''' <summary>Objednavka je odeslana dodavateli (OBJEDNAVKY.Je_Odeslano; pri odeslani i Datum_Odeslani, neni-li).</summary>
     Public Shared Property Odeslano(ByVal ID As Integer) As Boolean
         Get
             Return Priznak(ID, "Je_Odeslano")
@@ -34,7 +34,7 @@ Public Class Objednavka
         Set(ByVal value As Boolean)
             ZapsatPriznak(ID, "Je_Odeslano", value)
             If value Then
-                Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET Odeslani_Datum=getdate() WHERE ID=@ID AND Odeslani_Datum IS NULL", Database.Connection)
+                Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET Datum_Odeslani=getdate() WHERE ID=@ID AND Datum_Odeslani IS NULL", Database.Connection)
                 Try
                     cm.Parameters.AddWithValue("@ID", ID)
                     cm.ExecuteNonQuery()
@@ -75,7 +75,7 @@ Public Class Objednavka
         Dim NewID As Integer = Database.NewID("OBJEDNAVKY")
         If NewID < 1 Then Return -1
         Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET ID_Typ=2, Datum=getdate(), Termin=getdate(), Cislo_Objednavky=@Cislo, ID_Kontakt=@D, ID_Prijemce=-1, " &
-                                 "ID_Stredisko=@S, ID_Sklad=@K, ID_Mena=@HM, ID_MenaCizi=@M, Kurz=@Kurz, Objednavky_Skupina=@Sk, Je_Odeslano=0, Je_Vyrizeno=0, ID_Uzivatel=@U WHERE ID=@ID", Database.Connection)
+                                 "ID_Stredisko=@S, ID_Sklad=@K, ID_Mena=@HM, ID_MenaCizi=@M, Kurz=@Kurz, Skupina_Objednavek=@Sk, Je_Odeslano=0, Je_Vyrizeno=0, ID_Uzivatel=@U WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@Cislo", "OBJ" & Now.Year & NewID.ToString.PadLeft(5, "0"c))
             cm.Parameters.AddWithValue("@D", IDDodavatel)
