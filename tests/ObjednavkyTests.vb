@@ -132,6 +132,26 @@ Public Class ObjednavkyTests
     End Sub
 
     <Fact>
+    Public Sub OBJED_DODAV_SetAsSentMarksTheOrder()
+        Dim ID = Core.NETCore.Objednavky.Dodavatele.Objednavka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDDodavatel, 1, 1.0)
+        Using L = OpenOrders()
+            Dim List = Find(Of Synaptic_Objednavky_Vydane)(L, "Synaptic_Objednavky_Vydane1")
+            Dim Grid = Find(Of UltraGrid)(List, "Grd")
+            Dim Till = Now.AddSeconds(10)
+            Dim Row As UltraGridRow = Nothing
+            Do While Row Is Nothing AndAlso Now < Till
+                Application.DoEvents()
+                Row = Grid.Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) CInt(r.Cells("ID").Value) = ID)
+                Threading.Thread.Sleep(50)
+            Loop
+            Row.Selected = True
+            ClickTool(Toolbar(List, "UltraToolbarsManager1"), "SetAsSent")
+            Assert.Equal(1, CInt(Value("SELECT Je_Odeslano FROM OBJEDNAVKY WHERE ID=@ID", ID)))
+            Assert.Equal(DateTime.Today, CDate(Value("SELECT Datum_Odeslani FROM OBJEDNAVKY WHERE ID=@ID", ID)).Date)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OBJED_DODAV_WizardWantsASupplier()
         Using L = OpenOrders()
             Dim W = StartWizard(L)
