@@ -71,4 +71,6 @@ Public Enum SearchOptions
     Fulllike = Contains
     ' Tisk faktury (052): hledani jen v tomto vypisu, jako StartWith.
     OnlyThisStatement = StartWith
+    BeginsWith = StartWith
+    AnyWord = Contains
 End Enum

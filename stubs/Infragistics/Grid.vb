@@ -594,6 +594,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property ToolTipText As String
         Public Property Fixed As Boolean
         Public Property Enabled As Boolean = True
+        Public Property FixedHeaderIndicator As FixedHeaderIndicator
     End Class
 
     Public Class RowLayoutColumnInfo
@@ -1197,6 +1198,9 @@ Namespace Infragistics.Win.UltraWinGrid
         End Function
         Public Function GetCellText(column As UltraGridColumn) As String
             Return Cells(column).Text
+        End Function
+        Public Function GetCellValue(key As String) As Object
+            Return Cells(key).Value
         End Function
     End Class
 

@@ -63,6 +63,14 @@ Public Class ExchangeRates
         Native = _base
         Riziko = _base
         Sales = SellInvoice
+        ' The rate of a supplier's delivery note that closes orders (053 frmUzavritObjednavky).
+        dphMain = BuyInvoice
+        ' Supplier orders (053): the rate of the supplier's price-list currency.
+        Orders = BuyPriceCalculation
+        Dodavatel = BuyPriceCalculation
+        SelectedPartner = BuyPriceCalculation
+        MenaIS = BuyPriceCalculation
+        Buy = BuyPriceCalculation
     End Enum
 
     ''' <summary>
@@ -1097,6 +1105,10 @@ No_Rate:
 #End Region
 
 
+    ''' <summary>Uses the current moment and no particular customer.</summary>
+    Public Shared Function GetExchnageRate2(ByVal Type As UsingTypes, ByVal IDCurrency As Integer) As ExchnageRate
+        Return GetExchnageRate2(Type, IDCurrency, -1)
+    End Function
 End Class
 
 

@@ -16,6 +16,7 @@ Public Class AX_ObchodniPripad
         [ReadOnly] = 5
         CisloNazev = 6
         CC_TT = 7
+        OnlyButtons = LabeButtons
     End Enum
 
     Friend WithEvents LblPripad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

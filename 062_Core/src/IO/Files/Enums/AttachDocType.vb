@@ -54,5 +54,7 @@ Public Enum AttachDocType
     adt_Vraceny_polozka = 29
     ''' <summary>Prilohy a poznamky vydaneho dokladu (faktura, jeho editor 052), jako ostatni doklady.</summary>
     P_Prijmout = Dokument
+    ''' <summary>Objednavka u dodavatele (053).</summary>
+    IO_Suppliers = 30
 End Enum
 End Namespace

@@ -37,5 +37,7 @@ Public Enum DocumentType
     ''' <summary>Nabidky od dodavatelu a odberatelum (036).</summary>
     DodavatelskaNabidka = Core.[Shared].DocumentSeries.Enums.DocumentType.NabidkaDodavatele
     NABIDKY_ODBERATELUM = Core.[Shared].DocumentSeries.Enums.DocumentType.NabidkaOdberateli
+    ''' <summary>Objednavky u dodavatelu (053).</summary>
+    IO_Suppliers = 530001
 End Enum
 End Namespace

@@ -24,6 +24,7 @@ Namespace NETCore.Doklady.Prijate.Enums
         Cena_s_DPH = Zbozi
         MnozstvoveZmeny_CenaPoJednotkach = Zbozi
         Skupiny = Zbozi
+        NotDefined = Vse
     End Enum
 
 End Namespace

@@ -46,6 +46,8 @@ Namespace NETCore.Doklady.Vydane.Enums
         Dobropis = DOB
         DobropisFaktury = DOB
         Dobropisni_Faktura = DOB
+        ''' <summary>Hodnotovy dodaci list od dodavatele (053 uzavreni objednavek).</summary>
+        DlHodnoty = DodaciList
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>

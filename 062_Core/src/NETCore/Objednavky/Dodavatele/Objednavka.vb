@@ -1,8 +1,7 @@
 Namespace NETCore.Objednavky.Dodavatele
 ''' <summary>
-''' Objednavky dodavatelum (OBJEDNAVKY s ID_Typ 2): cislo a navrhy polozek drzi
-''' Core.Shared.Objednavky.Dodavatele.Objednavka (038); tato trida pridava zalozeni objednavky,
-''' jejich polozek a dokonceni, a rozhrani casti Objednavky (SetNew/GetInterface).
+''' Objednavky u dodavatelu: spolecne cteni drzi Core.Shared.Objednavky.Dodavatele.Objednavka
+''' (038), tato trida je dedi a pridava rozhrani casti Objednavky (SetNew/GetInterface).
 ''' </summary>
 Public Class Objednavka
     Inherits Core.[Shared].Objednavky.Dodavatele.Objednavka
@@ -17,48 +16,142 @@ Public Class Objednavka
         Return iInterface
     End Function
 
-    ''' <summary>Zalozi objednavku dodavateli pro stredisko a sklad relace; vraci jeji ID.</summary>
-    Public Shared Function Create(ByVal Relace As CurrentConnection.CurrentSessionInfo, ByVal IDDodavatel As Integer, ByVal IDMena As Integer, ByVal Kurz As Double, ByVal Poznamka As String) As Integer
-        Dim cm As New SqlCommand("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, ID_Stredisko, ID_Sklad, ID_Kontakt, ID_Mena, Kurz, Poznamka, ID_Uzivatel) " &
-                                 "VALUES (2, getdate(), @Stredisko, @Sklad, @Dodavatel, @Mena, @Kurz, @Poznamka, @Uzivatel); SELECT SCOPE_IDENTITY()", Database.Connection)
+    ''' <summary>Objednavka je vyrizena (OBJEDNAVKY.Je_Vyrizeno).</summary>
+    Public Shared Property Uzavreno(ByVal ID As Integer) As Boolean
+        Get
+            Return Priznak(ID, "Je_Vyrizeno")
+        End Get
+        Set(ByVal value As Boolean)
+            ZapsatPriznak(ID, "Je_Vyrizeno", value)
+        End Set
+    End Property
+
+    ''' <summary>Objednavka je odeslana dodavateli (OBJEDNAVKY.Je_Odeslano; pri odeslani i Datum_Odeslani, neni-li).</summary>
+    Public Shared Property Odeslano(ByVal ID As Integer) As Boolean
+        Get
+            Return Priznak(ID, "Je_Odeslano")
+        End Get
+        Set(ByVal value As Boolean)
+            ZapsatPriznak(ID, "Je_Odeslano", value)
+            If value Then
+                Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET Datum_Odeslani=getdate() WHERE ID=@ID AND Datum_Odeslani IS NULL", Database.Connection)
+                Try
+                    cm.Parameters.AddWithValue("@ID", ID)
+                    cm.ExecuteNonQuery()
+                Finally
+                    Database.Close(cm)
+                End Try
+            End If
+        End Set
+    End Property
+
+    Private Shared Function Priznak(ByVal ID As Integer, ByVal Sloupec As String) As Boolean
+        Dim cm As New SqlCommand("SELECT isnull(" & Sloupec & ",0) FROM OBJEDNAVKY WHERE ID=@ID", Database.Connection)
         Try
-            cm.Parameters.AddWithValue("@Stredisko", Relace.IDStredisko)
-            cm.Parameters.AddWithValue("@Sklad", Relace.IDSklad)
-            cm.Parameters.AddWithValue("@Dodavatel", IDDodavatel)
-            cm.Parameters.AddWithValue("@Mena", IDMena)
-            cm.Parameters.AddWithValue("@Kurz", Kurz)
-            cm.Parameters.AddWithValue("@Poznamka", Poznamka & "")
-            cm.Parameters.AddWithValue("@Uzivatel", CurrentConnection.mdCurrent.User.ID)
-            Return CInt(cm.ExecuteScalar)
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return Val(cm.ExecuteScalar() & "") = 1
         Finally
             Database.Close(cm)
         End Try
     End Function
 
-    ''' <summary>Prida do objednavky IDObjednavka polozku skupiny IDSkupina (karta IDKarta) v mnozstvi Mnozstvi.</summary>
-    Public Shared Sub CreateItem(ByVal IDDodavatel As Integer, ByVal IDObjednavka As Integer, ByVal IDSkupina As Integer, ByVal IDKarta As Integer, ByVal Mnozstvi As Double)
-        Dim cm As New SqlCommand("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Skupina, ID_SkladKarta, ID_Produkt, Mnozstvi) " &
-                                 "VALUES (@Objednavka, @Skupina, @Karta, (SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@Karta), @Mnozstvi)", Database.Connection)
+    Private Shared Sub ZapsatPriznak(ByVal ID As Integer, ByVal Sloupec As String, ByVal Hodnota As Boolean)
+        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET " & Sloupec & "=@H WHERE ID=@ID", Database.Connection)
         Try
-            cm.Parameters.AddWithValue("@Objednavka", IDObjednavka)
-            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
-            cm.Parameters.AddWithValue("@Karta", IDKarta)
-            cm.Parameters.AddWithValue("@Mnozstvi", Mnozstvi)
+            cm.Parameters.AddWithValue("@H", If(Hodnota, 1, 0))
+            cm.Parameters.AddWithValue("@ID", ID)
             cm.ExecuteNonQuery()
         Finally
             Database.Close(cm)
         End Try
     End Sub
 
-    ''' <summary>Dokonci zalozenou objednavku: dostane cislo (jeji ID), pokud jeste nema.</summary>
-    Public Shared Sub CommitOrderCreated(ByVal Relace As CurrentConnection.CurrentSessionInfo, ByVal IDObjednavka As Integer)
-        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET Cislo_objednavky=CAST(ID AS nvarchar(20)) WHERE ID=@ID AND isnull(Cislo_objednavky,'')=''", Database.Connection)
+    ''' <summary>
+    ''' Zalozi objednavku u dodavatele IDDodavatel (ID_Typ 2) strediska a skladu relace Session,
+    ''' v mene IDMena s kurzem Kurz; Skupina je skupina objednavek (OBJEDNAVKY.Objednavky_Skupina).
+    ''' Cislo je OBJ + rok + ID na pet mist. Vraci ID objednavky, -1 kdyz se nezalozila.
+    ''' </summary>
+    Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDodavatel As Integer, ByVal IDMena As Integer, ByVal Kurz As Double, Optional ByVal Skupina As String = "") As Integer
+        Dim NewID As Integer = Database.NewID("OBJEDNAVKY")
+        If NewID < 1 Then Return -1
+        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET ID_Typ=2, Datum=getdate(), Termin=getdate(), Cislo_Objednavky=@Cislo, ID_Kontakt=@D, ID_Prijemce=-1, " &
+                                 "ID_Stredisko=@S, ID_Sklad=@K, ID_Mena=@HM, ID_MenaCizi=@M, Kurz=@Kurz, Skupina_Objednavek=@Sk, Je_Odeslano=0, Je_Vyrizeno=0, ID_Uzivatel=@U WHERE ID=@ID", Database.Connection)
         Try
-            cm.Parameters.AddWithValue("@ID", IDObjednavka)
+            cm.Parameters.AddWithValue("@Cislo", "OBJ" & Now.Year & NewID.ToString.PadLeft(5, "0"c))
+            cm.Parameters.AddWithValue("@D", IDDodavatel)
+            cm.Parameters.AddWithValue("@S", Session.IDStredisko)
+            cm.Parameters.AddWithValue("@K", Session.IDSklad)
+            cm.Parameters.AddWithValue("@HM", Setting.SettingForMenaKurz.HlavniObchodniMena)
+            cm.Parameters.AddWithValue("@M", IDMena)
+            cm.Parameters.AddWithValue("@Kurz", If(Kurz = 0, 1.0, Kurz))
+            cm.Parameters.AddWithValue("@Sk", If(Skupina, ""))
+            cm.Parameters.AddWithValue("@U", CurrentConnection.mdCurrent.User.ID)
+            cm.Parameters.AddWithValue("@ID", NewID)
             cm.ExecuteNonQuery()
         Finally
             Database.Close(cm)
         End Try
-    End Sub
+        Return NewID
+    End Function
+
+    ''' <summary>
+    ''' Prida do objednavky IDObjednavka polozku zbozi skupiny IDSkupina od dodavatele IDDodavatel
+    ''' (produkt dodavatele se zalozi, neni-li), skladove karty IDKarta (-1 zadna), Mnozstvi kusu za
+    ''' cenu z ceniku dodavatele. Vraci ID polozky.
+    ''' </summary>
+    Public Shared Function CreateItem(ByVal IDDodavatel As Integer, ByVal IDObjednavka As Integer, ByVal IDSkupina As Integer, ByVal IDKarta As Integer, ByVal Mnozstvi As Double) As Integer
+        Dim IDProdukt As Integer = NETCore.Produkty.Produkt.GetID(IDSkupina, IDDodavatel, True)
+        Dim Cena As Double = Partneri.Dodavatel.Cenik.Cena(IDSkupina, IDDodavatel)
+        Dim cm As New SqlCommand("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, ID_SkladKarta, Produkt_Text, Mnozstvi, Mnozstvi_Dodano, Mnozstvi_Zruseno, Cena_MJ_Cizi, Cena_MJ_PoSleve, Cena_Celkem_PoSleve) " &
+                                 "SELECT @O, @P, @K, isnull(Kod_Zbozi,''), @M, 0, 0, @C, @C, @C*@M FROM SKLAD_Produkty WHERE ID=@G; SELECT SCOPE_IDENTITY()", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@O", IDObjednavka)
+            cm.Parameters.AddWithValue("@P", IDProdukt)
+            cm.Parameters.AddWithValue("@K", IDKarta)
+            cm.Parameters.AddWithValue("@M", Mnozstvi)
+            cm.Parameters.AddWithValue("@C", Cena)
+            cm.Parameters.AddWithValue("@G", IDSkupina)
+            Return CInt(Val(cm.ExecuteScalar() & ""))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Dokonceni zalozene objednavky (po vlozeni polozek): zapise vznik do zaznamu zmen. True, kdyz
+    ''' objednavka existuje.
+    ''' </summary>
+    Public Shared Function CommitOrderCreated(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer) As Boolean
+        If IDDodavatel(ID) = -1 Then Return False
+        ChangeLog.Logger.WriteLog(ID, ChangeLog.Enums.RecordTypes.Objednavka_Dodavatel, ChangeLog.Enums.RecordChangeTypes.Created, "Vytvoření objednávky: " & Cislo(ID))
+        Return True
+    End Function
+
+    ''' <summary>Dodavatel objednavky (OBJEDNAVKY.ID_Kontakt); -1, kdyz objednavka neni.</summary>
+    Public Shared Function IDDodavatel(ByVal ID As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT ID_Kontakt FROM OBJEDNAVKY WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Dim v = cm.ExecuteScalar()
+            If v Is Nothing OrElse IsDBNull(v) Then Return -1
+            Return CInt(v)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Prevede objednavku ID na dodavatele IDDodavatelNovy; True, kdyz se prevedla.</summary>
+    Public Shared Function ZmenitDodavatele(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal IDDodavatelNovy As Integer) As Boolean
+        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET ID_Kontakt=@D WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@D", IDDodavatelNovy)
+            cm.Parameters.AddWithValue("@ID", ID)
+            If cm.ExecuteNonQuery() = 0 Then Return False
+        Finally
+            Database.Close(cm)
+        End Try
+        ChangeLog.Logger.WriteLog(ID, ChangeLog.Enums.RecordTypes.Objednavka_Dodavatel, ChangeLog.Enums.RecordChangeTypes.Changed, "Změna dodavatele objednávky: " & Cislo(ID))
+        Return True
+    End Function
 End Class
 End Namespace
