@@ -95,8 +95,7 @@ GO
 -- The document item a chained item was added for (Core Doklady.Vydane.Polozka.AddChainedItem) and
 -- the item's movement direction (2 issue, 1 receipt).
 ALTER TABLE DOKLADY_Polozky ADD
-    ID_Polozka_Vazana int NULL,
-    ID_DruhPohybu int NULL
+    ID_Polozka_Vazana int NULL
 GO
 
 -- Trigger exceptions a user holds while changing a record (Core NETCore.DBTriggerController).
@@ -155,14 +154,12 @@ ALTER TABLE DOKLADY_Polozky ADD
     ID_Vozidlo int NULL,
     ID_MJednotka int NULL,
     ID_DPH int NULL,
-    DPHSazba float NULL,
     Cena_MJ_Cizi float NULL,
     Cena_MJ_DPH float NULL,
     Cena_MJ_Pult float NULL,
     Cena_MJ_PoSleve_Cizi float NULL,
     Cena_Celkem float NULL,
     Cena_Celkem_Cizi float NULL,
-    Cena_Celkem_DPH float NULL,
     Cena_Celkem_DPH_Cizi float NULL,
     Cena_Celkem_PoSleve_Cizi float NULL,
     Sleva_Castka float NULL,

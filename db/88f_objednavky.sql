@@ -5,13 +5,9 @@
 -- Orders (48_logistics.sql made the table): number, currencies and rate, sending and settling,
 -- order group, amounts, the source centre and warehouse of an inter-branch order, EDI sending.
 ALTER TABLE OBJEDNAVKY ADD
-    Cislo_Objednavky nvarchar(50) NULL,
     Cislo_Objednavky_Odberatele nvarchar(50) NULL,
-    ID_Sklad int NULL,
     ID_Objednatel int NULL,
-    ID_Mena int NULL,
     ID_MenaCizi int NULL,
-    Kurz float NULL,
     ID_OdeslaniZpusob int NULL,
     Odeslani int NULL,
     Je_Odeslano int NULL,
@@ -22,7 +18,6 @@ ALTER TABLE OBJEDNAVKY ADD
     Meziskladova int NULL,
     ID_StrediskoZdroj int NULL,
     ID_SkladZdroj int NULL,
-    Poznamka nvarchar(600) NULL,
     Skupina_Objednavek nvarchar(50) NULL,
     Castka float NULL,
     Castka_Cizi float NULL,
@@ -33,7 +28,6 @@ ALTER TABLE OBJEDNAVKY ADD
 GO
 
 ALTER TABLE OBJEDNAVKY_Polozky ADD
-    ID_SkladKarta int NULL,
     ID_TypPolozky int NULL,
     Produkt_Text nvarchar(255) NULL,
     Polozka_Text nvarchar(255) NULL,
@@ -112,20 +106,9 @@ CREATE TABLE OBJEDNAVKY_Navrhy_DATA (
 GO
 
 -- Customers' baskets (demand in the proposal).
-CREATE TABLE SKLAD_Kosik (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Produkt int NULL,
-    ID_Zakaznik int NULL,
-    Datum datetime NULL,
+ALTER TABLE SKLAD_Kosik ADD
     Mnozstvi float NULL,
-    Mnozstvi_Skladem float NULL,
-    Je_Poptavka int NULL,
-    Is_Deleted int NULL
-)
-GO
-
--- The intermediary a supplier's delivery notes go to (Partner.IDProstrednik).
-ALTER TABLE SYSTEM_Kontakty ADD ID_Prostrednik int NULL
+    Je_Poptavka int NULL
 GO
 
 -- Suppliers of goods by name (the proposal's supplier list).
@@ -149,13 +132,6 @@ GO
 
 -- The right to pick a supplier order into a delivery note (CoreOld.ARlong).
 INSERT INTO UZIVATELE_Opravneni_Seznam (ID, Nazev, ID_Level) VALUES (392, N'Objednávky dodavatelů - vybrat objednávku do dodacího listu', 0)
-GO
-
--- Received documents' items not yet taken into stock (goods on the way, in the proposal).
-ALTER TABLE DOKLADY_Polozky ADD
-    ID_DruhPohybu int NULL,
-    PrijmoutNaSklad int NULL,
-    PrijmutoNaSklad int NULL
 GO
 
 -- EDI state of a supplier order item.

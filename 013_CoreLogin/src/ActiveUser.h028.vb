@@ -2,14 +2,14 @@ Imports System.Data.SqlClient
 
 Partial Public Class ActiveUser
     ''' <summary>
-    ''' True, kdyz ma uzivatel pokladnu (je mu prirazena v UZIVATELE_Pokladny).
+    ''' True, kdyz ma uzivatel pokladnu (UZIVATELE.Is_Pokladna = 1), jako Core.NETCore.Users.User.MaPokladnu.
     ''' </summary>
     Public ReadOnly Property MaPokladnu() As Boolean
         Get
-            Dim cm As New SqlCommand("SELECT count(*) FROM UZIVATELE_Pokladny WHERE ID_Uzivatel=@ID", Login.Connection)
+            Dim cm As New SqlCommand("SELECT isnull(Is_Pokladna,0) FROM UZIVATELE WHERE ID=@ID", Login.Connection)
             Try
                 cm.Parameters.AddWithValue("@ID", iID)
-                Return CInt(cm.ExecuteScalar()) > 0
+                Return Val(cm.ExecuteScalar() & "") = 1
             Finally
                 Login.Close(Nothing, cm)
             End Try
