@@ -37,7 +37,7 @@ Public Class Tisk_PrijmovyDoklad
         ' BtnTisk carries DialogResult.OK, so the dialog closes with OK even when printing is
         ' skipped.
         If Not Me.ChkNetiskDoklad.Checked Then
-            Call Core.Printing.Print.Print(CboDokument.SelectedItem.DataValue, "Print document", Val(Me.Tag), "", "", "", "", CurrentConnection.mdCurrent.User.UserName, CboTiskarna.SelectedItem.DataValue, nm_Kopie.Value, CboKvalita.SelectedItem.DataValue, CboZdrojPapiru.SelectedItem.DataValue, PrinterUseTCPServer.NULL)
+            Call Core.Printing.Print.Print(CboDokument.SelectedItem.DataValue, "Print document", Val(Me.Tag), "", "", "", "", Core.CurrentConnection.mdCurrent.User.UserName, CboTiskarna.SelectedItem.DataValue, nm_Kopie.Value, CboKvalita.SelectedItem.DataValue, CboZdrojPapiru.SelectedItem.DataValue, PrinterUseTCPServer.NULL)
         End If
 
     End Sub

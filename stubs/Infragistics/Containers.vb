@@ -96,6 +96,7 @@ Namespace Infragistics.Win.UltraWinTree
     Public Enum UpdateMode
         [Default] = 0 : OnUpdate : OnCellChange : OnCellChangeOrLostFocus
         OnActiveNodeChange
+        OnNodeChange
     End Enum
 End Namespace
 

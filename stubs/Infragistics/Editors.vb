@@ -527,7 +527,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Property [ReadOnly] As Boolean
         Public Property HasMRUList As Boolean
         Public Property LimitToList As Boolean
-        Public Property CheckedListSettings As Object
+        Public ReadOnly Property CheckedListSettings As New CheckedListSettings
         Public Property BorderStyle As UIElementBorderStyle
         Public Property StyleSetName As String = ""
         Public Property ItemAppearance As New Appearance

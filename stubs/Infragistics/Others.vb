@@ -204,8 +204,9 @@ Namespace Infragistics.Win.UltraWinTree
         Public Function GetCellValue(column As UltraTreeNodeColumn) As Object
             Return Cells(column).Value
         End Function
-        ''' <summary>Repaints the tree that shows the node.</summary>
+        ''' <summary>Commits the cell values being edited and repaints the tree that shows the node.</summary>
         Public Sub Update()
+            Cells.CommitPending()
             If TreeView IsNot Nothing Then TreeView.Invalidate()
         End Sub
         Public Property DataKey As Object

@@ -512,12 +512,15 @@ End Namespace
 Namespace Infragistics.Win.UltraWinEditors
     Public Enum TrackBarButtonLocation
         [Default] = 0 : Left : Right : None : Both
+        BothSides
     End Enum
     Public Enum TickmarkLocation
         [Default] = 0 : TopOrLeft : BottomOrRight : Both : None
+        Inside
     End Enum
     Public Enum TrackBarViewStyle
         [Default] = 0 : Standard : Office2007 : ExcelWithPercent
+        Office2010
     End Enum
     Public Class TrackBarButtonSettings
         Public Property ButtonLocation As TrackBarButtonLocation

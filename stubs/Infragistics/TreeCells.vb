@@ -65,9 +65,16 @@ Namespace Infragistics.Win.UltraWinTree
             ed.Parent?.Controls.Remove(ed)
             ed.Dispose()
             If Not Equals(v, Value) Then
+                _pending = v
                 Node.Control?.OnCellValueChanged(New CellValueChangedEventArgs(Me, v))
+                _pending = Nothing
                 Value = v
             End If
+        End Sub
+        ''' <summary>The edited value that CellValueChanged reports and the node's Update commits.</summary>
+        Private _pending As Object
+        Friend Sub CommitPending()
+            If _pending IsNot Nothing Then Value = _pending
         End Sub
     End Class
 
@@ -135,6 +142,12 @@ Namespace Infragistics.Win.UltraWinTree
                 Return Item(column.Key)
             End Get
         End Property
+        ''' <summary>Stores the edited values that are being reported as changed (the node's Update).</summary>
+        Friend Sub CommitPending()
+            For Each c In _cells.Values
+                c.CommitPending()
+            Next
+        End Sub
     End Class
 
     Public Class CellEventArgs : Inherits EventArgs

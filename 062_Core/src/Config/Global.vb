@@ -85,6 +85,22 @@ Public Class [Global]
                 End Try
             End Get
         End Property
+        ''' <summary>
+        ''' Jak se hradi korekce (opravny doklad) v rozvozove pokladne: vydajovym (2) nebo prijmovym (1)
+        ''' pokladnim dokladem (SET_ID CorrectionPaymentConfimationType; chybejici radek = vydej).
+        ''' </summary>
+        Public ReadOnly Property CorrectionPaymentConfimationType As NETCore.Pokladna.Enums.TypPohybu
+            Get
+                Core.[Shared].Service.VerifySetID(CLng(InterfaceDefinition.SettingsCodes.CorrectionPaymentConfimationType), "2")
+                Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+                Try
+                    Cmd.Parameters.AddWithValue("@ID", CLng(InterfaceDefinition.SettingsCodes.CorrectionPaymentConfimationType))
+                    Return CType(If(Val(Cmd.ExecuteScalar & "") = 1, 1, 2), NETCore.Pokladna.Enums.TypPohybu)
+                Finally
+                    NETCore.Database.Close(Cmd)
+                End Try
+            End Get
+        End Property
     End Class
 End Class
 End Namespace

@@ -492,5 +492,17 @@ Public Class User
     End Property
 #End Region
 
+    ''' <summary>Prihlaseny uzivatel ma pokladnu (UZIVATELE.Is_Pokladna = 1).</summary>
+    Public Shared ReadOnly Property MaPokladnu As Boolean
+        Get
+            Dim cm As New SqlCommand("SELECT count(*) FROM UZIVATELE WHERE ID=@ID AND isnull(Is_Pokladna,0)=1", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", CurrentConnection.mdCurrent.User.ID)
+                Return CInt(cm.ExecuteScalar) > 0
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+    End Property
 End Class
 End Namespace

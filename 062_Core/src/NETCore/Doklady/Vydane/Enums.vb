@@ -40,6 +40,10 @@ Namespace NETCore.Doklady.Vydane.Enums
         Dobropisovy = 8
         Dobropis_Vydany = 8
         Prijata_faktura = 1
+        ''' <summary>Paragon jako pokladni doklad (hradi se pokladnim dokladem).</summary>
+        PokladniDoklad = 6
+        ''' <summary>Opravny doklad (korekce).</summary>
+        Korekce = 8
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>

@@ -1,0 +1,49 @@
+Imports System.Data.SqlClient
+Namespace NETCore.Doklady.Vydane
+''' <summary>
+''' Vydane doklady: udaje, ktere cte hromadne storno (052 Doklad_Storno_Hromadne).
+''' </summary>
+Partial Public Class Doklad
+
+    Private Shared Function Udaj(ByVal SQL As String, ByVal ID As Integer) As Object
+        Dim cm As New SqlCommand(SQL, Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Proverenii (uroven schvaleni) dokladu (DOKLADY.ID_Provereni); bez ni 0.</summary>
+    Public Shared Function IDApproving(ByVal ID As Integer) As Integer
+        Return CInt(Val(Udaj("SELECT isnull(ID_Provereni,0) FROM DOKLADY WHERE ID=@ID", ID) & ""))
+    End Function
+
+    ''' <summary>Doklad je sam stornovacim dokladem (DOKLADY.StornoDoklad).</summary>
+    Public Shared Function StornoDocument(ByVal ID As Integer) As Boolean
+        Return Val(Udaj("SELECT isnull(StornoDoklad,0) FROM DOKLADY WHERE ID=@ID", ID) & "") <> 0
+    End Function
+
+    ''' <summary>K dokladu je vystaven stornovaci doklad (doklad s ID_OriginDocument = ID a StornoDoklad).</summary>
+    Public Shared Function HasStorno(ByVal ID As Integer) As Boolean
+        Return Val(Udaj("SELECT count(*) FROM DOKLADY WHERE ID_OriginDocument=@ID AND isnull(StornoDoklad,0)<>0", ID) & "") > 0
+    End Function
+
+    ''' <summary>K dokladu je vystaven dobropis (doklad druhu 8 s ID_OriginDocument = ID).</summary>
+    Public Shared Function HasDobropis(ByVal ID As Integer) As Boolean
+        Return Val(Udaj("SELECT count(*) FROM DOKLADY WHERE ID_OriginDocument=@ID AND ID_DruhDokladu=@Druh", ID, CInt(Enums.Druhy.DobropisFA)) & "") > 0
+    End Function
+
+    Private Shared Function Udaj(ByVal SQL As String, ByVal ID As Integer, ByVal Druh As Integer) As Object
+        Dim cm As New SqlCommand(SQL, Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@Druh", Druh)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+End Class
+End Namespace

@@ -1,0 +1,45 @@
+-- 052 Vydej, delivery notes and receipts: the printing lists that the delivery cash desk
+-- (frmUhradaParagonu, Core Printing.PrintingLists) saves its ticked documents in for the print
+-- dialog, and the deleted items list (DOKLADY_Polozky_Storno) that a document's cancellation fills
+-- (Core Warehouse.Vydejka.CreateItem_DeletetedList_ByDocument) and ctlDeletedItems reads.
+CREATE TABLE PRINT_Seznamy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Typ int NULL,
+    ID_Uzivatel int NULL,
+    Datum datetime NULL
+)
+GO
+
+CREATE TABLE PRINT_Seznamy_Polozky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Seznam int NULL,
+    ID_Zaznam int NULL
+)
+GO
+
+CREATE TABLE DOKLADY_Polozky_Storno (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Polozka int NULL,
+    ID_Prijemka int NULL,
+    ID_Produkt int NULL,
+    ID_SkladKarta int NULL,
+    ID_Doklad int NULL,
+    ID_MJednotka int NULL,
+    ID_PolozkaZdroj int NULL,
+    Mnozstvi_Vydej float NULL,
+    Cena_MJ_Nakupni float NULL,
+    Cena_MJ_PoSleve float NULL,
+    Cena_Celkem_PoSleve float NULL,
+    Deleted_IDAction int NULL,
+    Deleted_Date datetime NULL,
+    Deleted_IDUzivatel int NULL
+)
+GO
+
+-- The delivery cash desk's list of unpaid issued documents (frmUhradaParagonu) reads the
+-- deposit amount and the cancellation date and reason of each document.
+ALTER TABLE DOKLADY ADD
+    Castka_Zaloha float NULL,
+    Je_Storno_Datum datetime NULL,
+    Je_Storno_Duvod nvarchar(255) NULL
+GO
