@@ -43,3 +43,11 @@ ALTER TABLE DOKLADY ADD
     Je_Storno_Datum datetime NULL,
     Je_Storno_Duvod nvarchar(255) NULL
 GO
+
+-- A delivery note's cancellation (Vydejka_Storno, Core Warehouse.Vydejka.Storno): when, by whom
+-- and why.
+ALTER TABLE DOKLADY_Prijemky ADD
+    Je_Storno_Datum datetime NULL,
+    Je_Storno_Uzivatel int NULL,
+    Je_Storno_Duvod nvarchar(255) NULL
+GO

@@ -5,7 +5,8 @@ Imports Infragistics.Win.UltraWinTree
 ''' <summary>
 ''' 052 Vydej, delivery notes and receipts, on the SQL Server stand-in: the tool Uhradit_Rozvoz
 ''' (frmUhradaParagonu), the delivery cash desk that pays ticked documents with cash vouchers
-''' (Core Pokladna.PokladniDoklad.Create and the payment it books in DOKLADY_Uhrady).
+''' (Core Pokladna.PokladniDoklad.Create and the payment it books in DOKLADY_Uhrady), and the
+''' cancellation of a delivery note (Vydejka_Storno, Core Warehouse.Vydejka.Storno).
 ''' </summary>
 <Collection("Start")>
 Public Class VydejkyTests
@@ -18,7 +19,15 @@ Public Class VydejkyTests
         Value("UPDATE UZIVATELE SET Is_Pokladna=1 WHERE ID=1")
     End Sub
 
+    Private ReadOnly Karty As New List(Of Integer)
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each K In Karty
+            Value("DELETE FROM DOKLADY_Prijemky WHERE ID IN (SELECT ID_Prijemka FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID)", K)
+            Value("DELETE FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID", K)
+            Value("DELETE FROM SKLAD_Produkty WHERE ID=(SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@ID)", K)
+            Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", K)
+        Next
         Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE Cislo_Dokladu LIKE N'T052B-%')")
         Value("DELETE FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE Cislo_Dokladu LIKE N'T052B-%')")
         Value("DELETE FROM DOKLADY WHERE Cislo_Dokladu LIKE N'T052B-%'")
@@ -92,4 +101,46 @@ Public Class VydejkyTests
         Assert.Equal(-1, Core.NETCore.Pokladna.PokladniDoklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, ID, Core.NETCore.Pokladna.PokladniDoklad.TypRadyPD.Rozvoz, True, 0, -1))
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad=@ID", ID)))
     End Sub
+
+#Region "Delivery note cancellation"
+    ''' <summary>A product in stock: its stock card in the session's warehouse with Stav pieces.</summary>
+    Private Function Karta(Kod As String, Stav As Double) As Integer
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (2, N'" & Kod & "') SELECT SCOPE_IDENTITY()"))
+        Dim ID = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, " & Stav & ", 40) SELECT SCOPE_IDENTITY()", Produkt))
+        Karty.Add(ID)
+        Return ID
+    End Function
+
+    Private Shared Function Stav(Karta As Integer) As Double
+        Return CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta))
+    End Function
+
+    ''' <summary>
+    ''' A delivery note of two items made as PCLVydejky.Add makes it (Core Warehouse.Vydejka.Create,
+    ''' CreateItem): stock goes down; its cancellation in Vydejka_Storno with a reason returns it.
+    ''' </summary>
+    <Fact>
+    Public Sub VydejkaStorno_CancelsTheNoteAndReturnsItsItemsToStock()
+        Dim K1 = Karta("T052B-V1", 10), K2 = Karta("T052B-V2", 5)
+        Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Dim ID = Core.NETCore.Warehouse.Vydejka.Create(Session, 1, 1, Core.NETCore.Warehouse.Enums.DruhVydeje.VydejkaMaterial, 1, False, -1, New Core.NETCore.Warehouse.Vydejka.CreateOptions)
+        For Each k In {K1, K2}
+            Dim Produkt = CInt(Value("SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@ID", k))
+            Assert.True(Core.NETCore.Warehouse.Vydejka.CreateItem(Session, ID, Produkt, k, 1, 2, "", 40, 60, 60, 1, 0, False, -1, True) > 0)
+        Next
+        Assert.Equal({8.0, 3.0}, {Stav(K1), Stav(K2)})
+
+        Using Frm As New IxleZa.Vydej.Vydejka_Storno(ID, True)
+            Frm.Show()
+            Find(Of Ixleza.Controls.ITextEditor)(Frm, "TxtDuvod").Text = "Zákazník odstoupil"
+            Find(Of Ixleza.Controls.IStandardButton)(Frm, "BtnOK").PerformClick()
+            Application.DoEvents()
+        End Using
+        Assert.Equal({10.0, 5.0}, {Stav(K1), Stav(K2)})
+        Assert.Equal("Zákazník odstoupil", CStr(Value("SELECT Je_Storno_Duvod FROM DOKLADY_Prijemky WHERE ID=@ID", ID)))
+        ' A second cancellation changes nothing.
+        Assert.False(Core.NETCore.Warehouse.Vydejka.Storno(ID, "znovu", True))
+        Assert.Equal(10.0, Stav(K1))
+    End Sub
+#End Region
 End Class

@@ -236,5 +236,33 @@ Public Class Vydejka
             Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>
+    ''' Stornuje vydejku ID: zapise storno (Je_Storno, datum, uzivatel, duvod) a s VratitNaSklad vrati
+    ''' vydane mnozstvi jejich polozek na skladove karty. Stornovanou vydejku znovu nestornuje; vraci True,
+    ''' kdyz storno zapsal.
+    ''' </summary>
+    Public Shared Function Storno(ByVal ID As Integer, ByVal Duvod As String, ByVal VratitNaSklad As Boolean) As Boolean
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET Je_Storno=1, Je_Storno_Datum=getdate(), Je_Storno_Uzivatel=@U, Je_Storno_Duvod=@Duvod WHERE ID=@ID AND isnull(Je_Storno,0)=0", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@U", CurrentConnection.mdCurrent.User.ID)
+            cm.Parameters.AddWithValue("@Duvod", Duvod & "")
+            cm.Parameters.AddWithValue("@ID", ID)
+            If cm.ExecuteNonQuery() < 1 Then Return False
+        Finally
+            Database.Close(cm)
+        End Try
+        If VratitNaSklad Then
+            Dim cv As New SqlCommand("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@ID AND P.ID_SkladKarta=SKLAD_Karty.ID),0) " &
+                                     "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID)", Database.Connection)
+            Try
+                cv.Parameters.AddWithValue("@ID", ID)
+                cv.ExecuteNonQuery()
+            Finally
+                Database.Close(cv)
+            End Try
+        End If
+        Return True
+    End Function
 End Class
 End Namespace

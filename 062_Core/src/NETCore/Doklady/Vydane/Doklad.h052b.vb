@@ -45,5 +45,12 @@ Partial Public Class Doklad
             Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>Datum storna dokladu (DOKLADY.Je_Storno_Datum); dokud neni stornovan, dnesni datum.</summary>
+    Public Shared Function DatumStorno(ByVal ID As Integer) As Date
+        Dim v As Object = Udaj("SELECT Je_Storno_Datum FROM DOKLADY WHERE ID=@ID", ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return Today
+        Return CDate(v)
+    End Function
 End Class
 End Namespace

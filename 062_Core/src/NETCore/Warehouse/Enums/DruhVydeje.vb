@@ -18,5 +18,7 @@ Public Enum DruhVydeje
     VratkaOdZakaznika = 27
     ''' <summary>Zapis reklamovane veci na sklad vraceneho zbozi (zpetne listy 027).</summary>
     ZapisReklamovaneVeci = 28
+    ''' <summary>Bezna vydejka zbozi (PCLVydejky.Add v 052).</summary>
+    VydejkaMaterial = 1
 End Enum
 End Namespace
