@@ -51,3 +51,29 @@ ALTER TABLE DOKLADY_Prijemky ADD
     Je_Storno_Uzivatel int NULL,
     Je_Storno_Duvod nvarchar(255) NULL
 GO
+
+-- The delivery note's print (Tisk_Vydejka): the note's payment form and last report, the
+-- customer's receivables and bonus points stored at its first print (Core Warehouse.Vydejka);
+-- a transport's payment form and whether its loading list is printed, and whether a delivery
+-- service issues a loading list with the note (Core Dopravy.Doprava, Doprava.Setting).
+ALTER TABLE DOKLADY_Prijemky ADD
+    ID_FormaUhrady int NULL,
+    ID_LastReport int NULL,
+    StavPohledavek float NULL,
+    StavBonusovychBodu float NULL
+GO
+
+ALTER TABLE DOPRAVA_CIS_SeznamDoprav ADD
+    ID_FormaUhrady int NULL,
+    NeprovadetTiskNL int NULL
+GO
+
+ALTER TABLE DOPRAVA_CIS_SkupinyDoprav ADD
+    GenerovatNakladovyList int NULL
+GO
+
+-- A partner's default report for delivery notes as 052's print asks for it
+-- (Partner.DefaultPrintReportForGroup, group DodacíListyVýdejky).
+ALTER TABLE SYSTEM_Kontakty ADD
+    DefaultReport_DodacíListyVýdejky int NULL
+GO

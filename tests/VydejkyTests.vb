@@ -6,7 +6,7 @@ Imports Infragistics.Win.UltraWinTree
 ''' 052 Vydej, delivery notes and receipts, on the SQL Server stand-in: the tool Uhradit_Rozvoz
 ''' (frmUhradaParagonu), the delivery cash desk that pays ticked documents with cash vouchers
 ''' (Core Pokladna.PokladniDoklad.Create and the payment it books in DOKLADY_Uhrady), and the
-''' cancellation of a delivery note (Vydejka_Storno, Core Warehouse.Vydejka.Storno).
+''' print and cancellation of a delivery note (Tisk_Vydejka, Vydejka_Storno, Core Warehouse.Vydejka).
 ''' </summary>
 <Collection("Start")>
 Public Class VydejkyTests
@@ -20,8 +20,11 @@ Public Class VydejkyTests
     End Sub
 
     Private ReadOnly Karty As New List(Of Integer)
+    Private Report As Integer = -1
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID", Report)
+        Value("DELETE FROM PRINT_Report WHERE ID=@ID", Report)
         For Each K In Karty
             Value("DELETE FROM DOKLADY_Prijemky WHERE ID IN (SELECT ID_Prijemka FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID)", K)
             Value("DELETE FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID", K)
@@ -116,18 +119,47 @@ Public Class VydejkyTests
     End Function
 
     ''' <summary>
-    ''' A delivery note of two items made as PCLVydejky.Add makes it (Core Warehouse.Vydejka.Create,
-    ''' CreateItem): stock goes down; its cancellation in Vydejka_Storno with a reason returns it.
+    ''' A delivery note of two items (2 pieces each) of cards K1 and K2 made as PCLVydejky.Add makes
+    ''' it (Core Warehouse.Vydejka.Create, CreateItem, issued from the cards).
     ''' </summary>
-    <Fact>
-    Public Sub VydejkaStorno_CancelsTheNoteAndReturnsItsItemsToStock()
-        Dim K1 = Karta("T052B-V1", 10), K2 = Karta("T052B-V2", 5)
+    Private Shared Function Vydejka(K1 As Integer, K2 As Integer) As Integer
         Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
         Dim ID = Core.NETCore.Warehouse.Vydejka.Create(Session, 1, 1, Core.NETCore.Warehouse.Enums.DruhVydeje.VydejkaMaterial, 1, False, -1, New Core.NETCore.Warehouse.Vydejka.CreateOptions)
         For Each k In {K1, K2}
             Dim Produkt = CInt(Value("SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@ID", k))
             Assert.True(Core.NETCore.Warehouse.Vydejka.CreateItem(Session, ID, Produkt, k, 1, 2, "", 40, 60, 60, 1, 0, False, -1, True) > 0)
         Next
+        Return ID
+    End Function
+
+    ''' <summary>
+    ''' Tisk_Vydejka prints the note with the chosen report through the print server's queue, marks
+    ''' it printed and keeps the report as its last one.
+    ''' </summary>
+    <Fact>
+    Public Sub TiskVydejka_QueuesTheNoteAndMarksItPrinted()
+        Dim ID = Vydejka(Karta("T052B-T1", 4), Karta("T052B-T2", 4))
+        Report = CInt(Value("INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies) VALUES (10, N'T052B výdejka', 0, 1) SELECT SCOPE_IDENTITY()"))
+        Using Frm As New IxleZa.Vydej.Tisk_Vydejka(ID)
+            Frm.Show()
+            Dim Cbo = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Frm, "CboDokument")
+            Cbo.SelectedItem = Cbo.Items.Cast(Of Infragistics.Win.ValueListItem).First(Function(x) CInt(x.DataValue) = Report)
+            Find(Of Ixleza.Controls.IStandardButton)(Frm, "BtnTisk").PerformClick()
+            Application.DoEvents()
+        End Using
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID", Report)))
+        Assert.True(Core.NETCore.Warehouse.Vydejka.Tisknuto(ID))
+        Assert.Equal(Report, Core.NETCore.Warehouse.Vydejka.IDLastReport(ID))
+    End Sub
+
+    ''' <summary>
+    ''' A delivery note of two items lowers stock; its cancellation in Vydejka_Storno with a reason
+    ''' returns it.
+    ''' </summary>
+    <Fact>
+    Public Sub VydejkaStorno_CancelsTheNoteAndReturnsItsItemsToStock()
+        Dim K1 = Karta("T052B-V1", 10), K2 = Karta("T052B-V2", 5)
+        Dim ID = Vydejka(K1, K2)
         Assert.Equal({8.0, 3.0}, {Stav(K1), Stav(K2)})
 
         Using Frm As New IxleZa.Vydej.Vydejka_Storno(ID, True)

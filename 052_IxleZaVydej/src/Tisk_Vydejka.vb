@@ -63,9 +63,9 @@ Public Class Tisk_Vydejka
             ' for delivery notes is passed as well.
             Select Case Vydejka.JeZahranicni(iIDDoklad)
                 Case False
-                    GetList_AvailableDocs2(PrintGroup, CboDokument, Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejkaDodaciList), Partner.DefaultPrintReportForGroup(iIDPrijemce, Partner.DefaultReportGroup.DodacíListyVýdejky))
+                    GetList_AvailableDocs2(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejkaDodaciList), Partner.DefaultPrintReportForGroup(iIDPrijemce, Partner.DefaultReportGroup.DodacíListyVýdejky))
                 Case True
-                    GetList_AvailableDocs2(PrintGroup, CboDokument, Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejkaAN), Partner.DefaultPrintReportForGroup(iIDPrijemce, Partner.DefaultReportGroup.DodacíListyVýdejky))
+                    GetList_AvailableDocs2(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejkaAN), Partner.DefaultPrintReportForGroup(iIDPrijemce, Partner.DefaultReportGroup.DodacíListyVýdejky))
             End Select
 
 
@@ -170,7 +170,7 @@ Public Class Tisk_Vydejka
             Dim iIDReportPostalOrder As Integer = Doprava.IDReportPostalOrder(iIDDoprava)
             ' A report ID of -1 means the carrier has no freight sheet template.
             If iIDReport > -1 And Not Core.Doprava.Setting.NeprovadetTiskNL(iIDDoprava) Then
-                Dim objDocSetting As Core.Setting.Structures.PrintDocumentSetting
+                Dim objDocSetting As Core.Shared.Setting.Structures.PrintDocumentSetting
                 objDocSetting = SettingForPrint.DocumentSetting(iIDReport)
 
                 Core.Printing.Print.Print(iIDReport, "Dodací list: " & sCislo, iIDNakladovyList, "", "", "", "", Core.CurrentConnection.mdCurrent.User.UserName, objDocSetting.Printer, objDocSetting.Copies, objDocSetting.Quality, objDocSetting.PaperSource, Core.Printing.ReportSetting.UsePrintServer(iIDReport))

@@ -135,5 +135,41 @@ Public Module Print
         Report.ExportToDisk(Soubor)
         Return Soubor
     End Function
+
+    ''' <summary>Doklady, jejichz polozky CreateExportItems vyvazi.</summary>
+    Public Enum ExportItemsType
+        Doklad = 1
+        Vydejka = 2
+    End Enum
+
+    ''' <summary>
+    ''' Vyvede polozky dokladu nebo vydejky ID (kod, mnozstvi, cena za MJ a celkem po sleve) do
+    ''' souboru v docasne slozce jako text oddeleny strednikem (u CSV_delimiter_tab tabulatorem), s radkem
+    ''' hlavicky, kdyz S_Hlavickou nebo format s hlavickou; vraci cestu k souboru. Nazev: jmeno souboru
+    ''' (prazdne = dle dokladu).
+    ''' </summary>
+    Public Function CreateExportItems(ByVal ID As Integer, ByVal Typ As ExportItemsType, ByVal Format As NETCore.Exporting.DataExporter.ExportType, ByVal S_Hlavickou As Boolean, ByVal Nazev As String) As String
+        Dim Oddelovac As String = If(Format = NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_tab, vbTab, ";")
+        If Trim(Nazev) = "" Then Nazev = If(Typ = ExportItemsType.Vydejka, "Vydejka_", "Doklad_") & ID
+        Dim Soubor As String = System.IO.Path.Combine(System.IO.Path.GetTempPath, Nazev & ".csv")
+        Dim cm As New SqlCommand("SELECT P.Kod_Zbozi, D.Mnozstvi_Vydej, D.Cena_MJ_PoSleve, D.Cena_Celkem_PoSleve FROM DOKLADY_Polozky D LEFT JOIN SKLAD_Produkty P ON P.ID=D.ID_Produkt WHERE " &
+                                 If(Typ = ExportItemsType.Vydejka, "D.ID_Prijemka", "D.ID_Doklad") & "=@ID ORDER BY D.ID", Global.Core.NETCore.Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            rd = cm.ExecuteReader
+            Using w As New System.IO.StreamWriter(Soubor, False, System.Text.Encoding.UTF8)
+                If S_Hlavickou OrElse Format = NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_semicolon_with_header_rows Then
+                    w.WriteLine(String.Join(Oddelovac, {"Kod", "Mnozstvi", "Cena MJ", "Cena celkem"}))
+                End If
+                While rd.Read
+                    w.WriteLine(String.Join(Oddelovac, {rd(0) & "", rd(1) & "", rd(2) & "", rd(3) & ""}))
+                End While
+            End Using
+        Finally
+            Global.Core.NETCore.Database.Close(rd, cm)
+        End Try
+        Return Soubor
+    End Function
 End Module
 End Namespace

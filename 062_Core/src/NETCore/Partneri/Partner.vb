@@ -735,6 +735,8 @@ Public Class Partner
         OrdersToSupplier = 5
         ''' <summary>Nakup: soupisy vracenych polozek dodavateli (027).</summary>
         Purchase = 6
+        ''' <summary>Dodaci listy - vydejky, jak je tiskne 052 (Tisk_Vydejka).</summary>
+        DodacíListyVýdejky = 7
     End Enum
 
     Public Shared Property DefaultPrintReportForGroup(ByVal ID As Integer, ByVal Group As DefaultReportGroup) As Integer

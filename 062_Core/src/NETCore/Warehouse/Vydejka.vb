@@ -264,5 +264,54 @@ Public Class Vydejka
         End If
         Return True
     End Function
+
+    ''' <summary>Forma uhrady vydejky (DOKLADY_Prijemky.ID_FormaUhrady); bez ni -1.</summary>
+    Public Shared Function IDFormaUhrady(ByVal ID As Integer) As Integer
+        Return CInt(Val(Sloupec(ID, "ID_FormaUhrady", -1)))
+    End Function
+
+    ''' <summary>Castka vydejky v jeji mene: soucet polozek po sleve (DOKLADY_Polozky.Cena_Celkem_PoSleve).</summary>
+    Public Shared Function CastkaCizi(ByVal ID As Integer) As Double
+        Dim cm As New SqlCommand("SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return Database.cSysnum(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Vydejka je v cizi mene (ID_Mena_Cizi jina nez hlavni obchodni mena).</summary>
+    Public Shared Function JeZahranicni(ByVal ID As Integer) As Boolean
+        Dim m As Integer = IDMenaCizi(ID)
+        Return m > 0 AndAlso m <> Setting.SettingForMenaKurz.HlavniObchodniMena
+    End Function
+
+    ''' <summary>Posledni tiskopis, kterym byla vydejka vytistena nebo odeslana (DOKLADY_Prijemky.ID_LastReport); -1 zadny.</summary>
+    Public Shared Property IDLastReport(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_LastReport", -1)))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_LastReport", value)
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Ulozi do vydejky stav odberatele v dobe tisku: jeho neuhrazene pohledavky (vydane doklady bez uhrady)
+    ''' a soucet jeho bonusovych bodu (SYSTEM_Kontakty_BonusPoints).
+    ''' </summary>
+    Public Shared Sub UlozitDoVydejkyAktualniStavPohledavekaBonusovychBodu(ByVal ID As Integer)
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET " &
+                                 "StavPohledavek=(SELECT isnull(sum(isnull(D.Castka,0) - isnull((SELECT sum(U.Castka) FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=D.ID),0)),0) FROM DOKLADY D WHERE D.ID_Kontakt=DOKLADY_Prijemky.ID_Dodavatel AND D.ID_TypDokladu=@Typ AND isnull(D.Je_Storno,0)=0), " &
+                                 "StavBonusovychBodu=(SELECT isnull(sum(B.Points),0) FROM SYSTEM_Kontakty_BonusPoints B WHERE B.ID_Partner=DOKLADY_Prijemky.ID_Dodavatel) WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Typ", CInt(Doklady.Vydane.Enums.Typy.Vydane))
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
 End Class
 End Namespace

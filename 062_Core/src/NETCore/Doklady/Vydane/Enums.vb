@@ -72,6 +72,9 @@ Namespace NETCore.Doklady.Vydane.Enums
     Public Enum VychoziTiskopisy
         AB_DodaciList = 1
         Tisk_Zpětného_listu_Rekl = 27
+        ''' <summary>Vydejka (dodaci list) a vydejka v cizi mene (052 Tisk_Vydejka).</summary>
+        VydejkaDodaciList = 28
+        VydejkaAN = 29
     End Enum
 
     ''' <summary>Ceny dokladu (DOKLADY.TypCeny): s dani nebo bez dane.</summary>
