@@ -61,7 +61,7 @@ ALTER TABLE SYSTEM_Kontakty ADD
     DefaultReport_Dobropisy int NULL,
     DefaultReport_Vydejky int NULL,
     DefaultReport_OrdersToSupplier int NULL,
-    ID_Prijemce int NULL,
+    ID_PrijemceZbozi int NULL,
     OnlineWS int NULL,
     OnlineWSType int NULL,
     OnlineWSUpdateOFFLine int NULL,

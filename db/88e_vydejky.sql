@@ -77,3 +77,36 @@ GO
 ALTER TABLE SYSTEM_Kontakty ADD
     DefaultReport_DodacíListyVýdejky int NULL
 GO
+
+-- Automatic invoicing of delivery notes (SPRAVCE_FAKTURACE, FrmFakturace_Automaticka): a note's
+-- dispatch date, its "dispatch with something else" flag, note and transport sub-service; the
+-- quantity of an order's items still to dispatch; the item a chained item hangs on; a
+-- transport's label print; the automatic items of a transport (Core AutomatedItems).
+ALTER TABLE DOKLADY_Prijemky ADD
+    Datum_Expedice datetime NULL,
+    Expedovat_sNecim int NULL,
+    Poznamka nvarchar(max) NULL,
+    ID_Doprava_Poddoprava int NULL
+GO
+
+ALTER TABLE OBJEDNAVKY_Polozky ADD
+    Mnozstvi_Expedovat float NULL
+GO
+
+ALTER TABLE DOKLADY_Polozky ADD
+    ID_PolozkaZdroj int NULL
+GO
+
+ALTER TABLE DOPRAVA_CIS_SeznamDoprav ADD
+    Tiskopis_ID_Stitek int NULL,
+    Tisknout_Stitek int NULL
+GO
+
+CREATE TABLE AUTOMAT_Polozky_Dopravy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Doprava int NULL,
+    ID_Produkt int NULL,
+    Cena_MJ float NULL,
+    Mnozstvi float NULL
+)
+GO

@@ -25,7 +25,7 @@ Public Class PoptavkyTests
         For Each Nazev In {"Test 040 Alfa", "Test 040 Beta"}
             ' The partner is its own recipient, as the customers' card saves the recipient.
             Dim ID = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, Ulice, Mesto, PSC, ICO) VALUES (N'" & Nazev & "', 0, N'Hlavní 1', N'Brno', N'60200', N'04004004'); SELECT SCOPE_IDENTITY()"))
-            Value("UPDATE SYSTEM_Kontakty SET ID_Prijemce=@ID WHERE ID=@ID", ID)
+            Value("UPDATE SYSTEM_Kontakty SET ID_PrijemceZbozi=@ID WHERE ID=@ID", ID)
             Partneri.Add(ID)
         Next
     End Sub

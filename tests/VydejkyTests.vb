@@ -6,7 +6,8 @@ Imports Infragistics.Win.UltraWinTree
 ''' 052 Vydej, delivery notes and receipts, on the SQL Server stand-in: the tool Uhradit_Rozvoz
 ''' (frmUhradaParagonu), the delivery cash desk that pays ticked documents with cash vouchers
 ''' (Core Pokladna.PokladniDoklad.Create and the payment it books in DOKLADY_Uhrady), and the
-''' print and cancellation of a delivery note (Tisk_Vydejka, Vydejka_Storno, Core Warehouse.Vydejka).
+''' print and cancellation of a delivery note (Tisk_Vydejka, Vydejka_Storno, Core Warehouse.Vydejka),
+''' and SPRAVCE_FAKTURACE, the automatic invoicing of dispatched delivery notes (FrmFakturace_Automaticka).
 ''' </summary>
 <Collection("Start")>
 Public Class VydejkyTests
@@ -14,15 +15,19 @@ Public Class VydejkyTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, -1)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
         Value("UPDATE UZIVATELE SET Is_Pokladna=1 WHERE ID=1")
     End Sub
 
     Private ReadOnly Karty As New List(Of Integer)
     Private Report As Integer = -1
+    Private Doprava As Integer = -1
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM DOKLADY WHERE ID IN (SELECT ID_Doklad FROM DOKLADY_Prijemky WHERE ID_Doprava=@ID)", Doprava)
+        Value("DELETE FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@ID", Doprava)
+        Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy=N'T052B odběratel'")
         Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID", Report)
         Value("DELETE FROM PRINT_Report WHERE ID=@ID", Report)
         For Each K In Karty
@@ -122,9 +127,9 @@ Public Class VydejkyTests
     ''' A delivery note of two items (2 pieces each) of cards K1 and K2 made as PCLVydejky.Add makes
     ''' it (Core Warehouse.Vydejka.Create, CreateItem, issued from the cards).
     ''' </summary>
-    Private Shared Function Vydejka(K1 As Integer, K2 As Integer) As Integer
+    Private Shared Function Vydejka(K1 As Integer, K2 As Integer, Optional Odberatel As Integer = 1) As Integer
         Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
-        Dim ID = Core.NETCore.Warehouse.Vydejka.Create(Session, 1, 1, Core.NETCore.Warehouse.Enums.DruhVydeje.VydejkaMaterial, 1, False, -1, New Core.NETCore.Warehouse.Vydejka.CreateOptions)
+        Dim ID = Core.NETCore.Warehouse.Vydejka.Create(Session, Odberatel, Odberatel, Core.NETCore.Warehouse.Enums.DruhVydeje.VydejkaMaterial, 1, False, -1, New Core.NETCore.Warehouse.Vydejka.CreateOptions)
         For Each k In {K1, K2}
             Dim Produkt = CInt(Value("SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@ID", k))
             Assert.True(Core.NETCore.Warehouse.Vydejka.CreateItem(Session, ID, Produkt, k, 1, 2, "", 40, 60, 60, 1, 0, False, -1, True) > 0)
@@ -173,6 +178,49 @@ Public Class VydejkyTests
         ' A second cancellation changes nothing.
         Assert.False(Core.NETCore.Warehouse.Vydejka.Storno(ID, "znovu", True))
         Assert.Equal(10.0, Stav(K1))
+    End Sub
+#End Region
+
+#Region "Automatic invoicing"
+    ''' <summary>
+    ''' SPRAVCE_FAKTURACE lists a dispatched, not yet invoiced delivery note under its customer; Start
+    ''' (answered Yes) makes one invoice of the customer's notes and moves their items onto it.
+    ''' </summary>
+    <Fact>
+    Public Sub SpravceFakturace_InvoicesTheDispatchedNotesOfACustomer()
+        Dim Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (N'T052B odběratel') SELECT SCOPE_IDENTITY()"))
+        Dim ID = Vydejka(Karta("T052B-F1", 6), Karta("T052B-F2", 6), Odberatel)
+        Doprava = CInt(Value("INSERT INTO DOPRAVA_CIS_SkupinyDoprav (NazevDopravy) VALUES (N'T052B doprava') SELECT SCOPE_IDENTITY()"))
+        Value("UPDATE DOKLADY_Prijemky SET Datum_Expedice=getdate(), ID_Doprava=" & Doprava & ", ID_FormaUhrady=1 WHERE ID=@ID", ID)
+        Dim Zpravy As New List(Of String)
+        Using Frm As New IxleZa.Vydej.FrmFakturace_Automaticka
+            Frm.Show()
+            Find(Of Ixleza.Controls.IStandardButton)(Frm, "BtnRefresh").PerformClick()
+            Application.DoEvents()
+            Dim Grd = Find(Of Core.IxleZaGrid)(Frm, "Grd")
+            Dim Radek = Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID_Doprava").Value) = Doprava)
+            Radek.Selected = True
+            Using Tick As New Timer With {.Interval = 100}
+                AddHandler Tick.Tick, Sub()
+                                          Dim Dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(d) d.Visible AndAlso d.Modal)
+                                          If Dlg Is Nothing Then Return
+                                          Zpravy.Add(Dlg.GetType.Name)
+                                          Dlg.DialogResult = DialogResult.Yes
+                                      End Sub
+                Tick.Start()
+                Find(Of Ixleza.Controls.IStandardButton)(Frm, "BtnStart").PerformClick()
+                Tick.Stop()
+            End Using
+            Application.DoEvents()
+        End Using
+        Assert.Single(Zpravy)
+        Dim Faktura = Core.NETCore.Warehouse.Vydejka.IDDoklad(ID)
+        Assert.True(Faktura > 0)
+        Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID=@ID", Faktura)))
+        Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", Faktura)))
+        ' Two items of 2 pieces at 40, totalled once the notes are on the invoice.
+        Assert.Equal(160.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", Faktura)))
+        Assert.Equal(Doprava, CInt(Value("SELECT ID_Doprava FROM DOKLADY WHERE ID=@ID", Faktura)))
     End Sub
 #End Region
 End Class

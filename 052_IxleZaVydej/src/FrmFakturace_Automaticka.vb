@@ -464,7 +464,7 @@ Public Class FrmFakturace_Automaticka
             ' fiscal printer instead.
             If Core.NETCore.Hardware.FiscalRegister.LoadFiskalSettings.PouzivatFiskalniModul = False Then
 
-                Dim ps As Core.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(IDKlasickaFaktura)
+                Dim ps As Core.Shared.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(IDKlasickaFaktura)
                 ' IIf evaluates both arguments, so cboTiskarna must have a selected item even when
                 ' chkZvolitTiskarnu is off.
                 Tiskport = IIf(chkZvolitTiskarnu.Checked, cboTiskarna.SelectedItem.DataValue, ps.Printer)
@@ -565,7 +565,7 @@ Public Class FrmFakturace_Automaticka
 
             Core.NETCore.UserInterface.UI.MultitaskChange(IDKontakt.ToString, 60)
 
-            Dim ps2 As Core.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(IDTiskCislo)
+            Dim ps2 As Core.Shared.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(IDTiskCislo)
 
             ' The same IIf rule applies here: cboTiskarna needs a selected item even when the
             ' checkbox is off.
@@ -609,7 +609,7 @@ Public Class FrmFakturace_Automaticka
                     ' The waybill is printed only when a report is set for the carrier and
                     ' printing is not switched off for it.
                     If TiskNL > 0 And Not Core.Doprava.Setting.NeprovadetTiskNL(IDDoprava) Then
-                        Dim po2 As Core.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(TiskNL)
+                        Dim po2 As Core.Shared.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(TiskNL)
                         Printing.Print.Print(TiskNL, po2.DocName, IDNakladovyDokladFaktura, "", "", "", "", CurrentConnection.mdCurrent.User.UserName, po2.Printer, po2.Copies, po2.Quality, po2.PaperSource, Printing.ReportSetting.UsePrintServer(TiskNL))
                     End If
 
@@ -652,11 +652,11 @@ Public Class FrmFakturace_Automaticka
 
                         Select Case PocetStran
                             Case Is = 1
-                                Dim ps3 As Core.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(97)
+                                Dim ps3 As Core.Shared.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(97)
                                 Printing.Print.PrintOnLocal(97, IDDokladHlavicka, "", "", "", "", ps3.Printer, ps3.Copies, Printing.Enums.QryType.Doklad, "Faktura s alonží", 0, 0)
 
                             Case Else
-                                Dim ps3 As Core.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(98)
+                                Dim ps3 As Core.Shared.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(98)
 
                                 If ps3.MultiPrinterDocument Then
                                     Printing.Print.PrintOnLocal(98, IDDokladHlavicka, "", "", "", "", ps3.OtherPagePrinter, ps3.Copies, Printing.Enums.QryType.Doklad, "Faktura s alonží", 1, PocetStran - 1)

@@ -171,5 +171,48 @@ Public Module Print
         End Try
         Return Soubor
     End Function
+
+    ''' <summary>Jako PrintOnLocal; tiskne strany OdStrany az DoStrany (0, 0 = vsechny), ktere jdou do ulohy jako jeji kvalita tisku "Strany".</summary>
+    Public Function PrintOnLocal(ByVal DocID As Integer, ByVal Qry As String, ByVal Qry2 As String, ByVal Qry3 As String, ByVal Qry4 As String, ByVal Qry5 As String, ByVal Printer As String, ByVal Copies As Integer, ByVal Type As QryType, ByVal DocName As String, ByVal OdStrany As Integer, ByVal DoStrany As Integer) As Boolean
+        Return Print(DocID, DocName, Qry, Qry2, Qry3, Qry4, Qry5, "", Printer, Copies, If(OdStrany > 0, "Strany " & OdStrany & "-" & DoStrany, ""))
+    End Function
+
+    ''' <summary>
+    ''' Pocet stran sestavy DocID s vyberem Qry: stand-in sestav tiskne radek na radek, strana ma RadkuNaStranu
+    ''' radku; sestava bez radku ma jednu stranu.
+    ''' </summary>
+    Public Function GetReportTotalPageCount(ByVal DocID As Integer, ByVal Qry As String, ByVal Qry2 As String, ByVal Qry3 As String, ByVal Qry4 As String, ByVal Qry5 As String, ByVal Type As QryType) As Integer
+        Const RadkuNaStranu As Integer = 60
+        Dim Report = IO.GetReport(DocID)
+        Try
+            Report.RecordSelectionFormula = Qry
+            Return Math.Max(1, CInt(Math.Ceiling(Report.GetData.Rows.Count / RadkuNaStranu)))
+        Finally
+            Report.Close()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Zapise paragon IDDoklad (vydany doklad) do fiskalniho modulu FM520: prikaz PARAGON s cislem a castkou
+    ''' dokladu; pri uspechu oznaci doklad jako vytisteny pres fiskal (DOKLADY.PrintedOnFiskal). Vraci stav pokladny.
+    ''' </summary>
+    Public Function PrintParagonOnFiskal_FM520(ByVal IDDoklad As Integer, ByVal Kopie As Boolean, ByVal Hotovost As Boolean, ByVal ZapsatUhradu As Boolean) As FM520Control.NavratovyStav
+        Dim c = Global.Core.NETCore.Doklady.UniversalController.Castka(IDDoklad)
+        Dim Linka As New FiskalniLinka(FM520_SerialPortSettings.LoadSerPortSettings)
+        Dim Stav As FM520Control.NavratovyStav
+        Try
+            Stav = Linka.Posli(If(Kopie, "KOPIE", "PARAGON"), IDDoklad, Global.Core.NETCore.Doklady.Vydane.Doklad.CisloDokladu(IDDoklad), CastkaPlatidla(If(Hotovost, "Hotovost", "PlatebniKarta"), c.Castka))
+        Finally
+            Linka.Close()
+        End Try
+        If Stav = FM520Control.NavratovyStav.OK_WithESC AndAlso Not Kopie Then
+            Using cn = Global.Core.NETCore.Database.Connection
+                Dim cm As New SqlCommand("UPDATE DOKLADY SET PrintedOnFiskal=1 WHERE ID=@ID", cn)
+                cm.Parameters.AddWithValue("@ID", IDDoklad)
+                cm.ExecuteNonQuery()
+            End Using
+        End If
+        Return Stav
+    End Function
 End Module
 End Namespace

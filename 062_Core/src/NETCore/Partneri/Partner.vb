@@ -824,10 +824,10 @@ Public Class Partner
         End Get
     End Property
 
-    ''' <summary>Prijemce zbozi partnera (ID_Prijemce); -1, kdyz neni nastaven.</summary>
+    ''' <summary>Prijemce zbozi partnera (ID_PrijemceZbozi); -1, kdyz neni nastaven.</summary>
     Public Shared ReadOnly Property IDPrijemce(ByVal ID As Integer, ByVal ForDate As Date) As Integer
         Get
-            Dim v As Integer = CInt(Val(Hodnota(ID, "ID_Prijemce") & ""))
+            Dim v As Integer = CInt(Val(Hodnota(ID, "ID_PrijemceZbozi") & ""))
             Return If(v > 0, v, -1)
         End Get
     End Property

@@ -71,6 +71,7 @@ Public MustInherit Class PokladniDoklad
     Public Enum TypRadyPD
         Standardni = 0
         Rozvoz = 1
+        Prijmovy = 0
     End Enum
 
     ''' <summary>

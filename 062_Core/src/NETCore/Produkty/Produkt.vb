@@ -84,5 +84,16 @@ Public Class Produkt
         Next
         Return r
     End Function
+
+    ''' <summary>Kod skupiny produktu IDProdukt a zkratka jeho dodavatele ("KOD ZKR").</summary>
+    Public Shared Function KodSkupiny_ZkratkaDodavatele(ByVal IDProdukt As Integer) As String
+        Dim cm As New SqlCommand("SELECT isnull(S.Kod_Zbozi,'') + ' ' + isnull(K.JeDodavatel_Zkratka,'') FROM SKLAD_Produkty P LEFT JOIN SKLAD_Produkty S ON S.ID=P.ID_Parent LEFT JOIN SYSTEM_Kontakty K ON K.ID=P.ID_Dodavatel WHERE P.ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDProdukt)
+            Return Trim(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -119,7 +119,7 @@ Public Class UI
 
     ''' <summary>Okno uloh, kazda s vlastnim prubehem (klic ulohy).</summary>
     Public Class MultitaskForm
-        Inherits TaskForm
+        Inherits MultitaskProgress
         Private ReadOnly Tasks As New Dictionary(Of String, ProgressBar)
         Private ReadOnly List As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown, .AutoScroll = True}
 
@@ -151,5 +151,21 @@ Public Class UI
             End Set
         End Property
     End Class
+
+    ''' <summary>Kde se okno s prubehy uloh ukaze.</summary>
+    Public Enum TaskFormPosition
+        CenterParent = 0
+        RightToTop = 1
+        RightToBottom = 2
+    End Enum
+
+    ''' <summary>Jako MultitaskShow; okno se postavi do rohu obrazovky dle Position.</summary>
+    Public Shared Sub MultitaskShow(ByVal Owner As Control, ByVal Modal As Boolean, ByVal Position As TaskFormPosition)
+        MultitaskShow(Owner, Modal)
+        If Position = TaskFormPosition.CenterParent Then Return
+        Dim Plocha As Rectangle = Screen.FromControl(Multitask).WorkingArea
+        Multitask.StartPosition = FormStartPosition.Manual
+        Multitask.Location = New Point(Plocha.Right - Multitask.Width, If(Position = TaskFormPosition.RightToTop, Plocha.Top, Plocha.Bottom - Multitask.Height))
+    End Sub
 End Class
 End Namespace

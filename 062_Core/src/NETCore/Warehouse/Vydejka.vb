@@ -37,7 +37,10 @@ Public Class Vydejka
                                       ByVal SlevaProcenta As Double, ByVal BezDPH As Boolean, ByVal IDVyrobek As Integer, ByVal Zpracovat As Boolean, Optional ByVal IDObjednavka As Integer = -1,
                                       Optional ByVal IDPripad As Integer = -1, Optional ByVal IDObjednavkaPolozka As Integer = -1, Optional ByVal IDProdejce As Integer = -1, Optional ByVal IDParentItem As Integer = -1, Optional ByVal Negate As Boolean = False,
                                       Optional ByVal IDReklamace As Integer = -1, Optional ByVal IDOriginItem As Integer = -1, Optional ByVal IDVratka As Integer = -1, Optional ByVal IDVratkaPolozka As Integer = -1, Optional ByVal IDSklad As Integer = -1, Optional ByVal IDPozice As Integer = -1) As Integer
-        Return Prijemka.ZapsatPolozku(IDVydejka, IDProdukt, IDSkladKarta, IDMJ, 0, Mnozstvi, Poznamka, CenaVydejni, Zpracovat)
+        Dim ID As Integer = Prijemka.ZapsatPolozku(IDVydejka, IDProdukt, IDSkladKarta, IDMJ, 0, Mnozstvi, Poznamka, CenaVydejni, Zpracovat)
+        ' Polozka vydejky, ktera jeste neni na zadnem dokladu, ma ID_Doklad -1 (jak ji hleda fakturace vydejek).
+        If ID > 0 Then PolozkaDoDokladu(-1, ID)
+        Return ID
     End Function
 
     ''' <summary>Interni vydejka (DOKLADY_Prijemky.Je_Interni = 1).</summary>

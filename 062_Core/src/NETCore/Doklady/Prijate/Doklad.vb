@@ -115,5 +115,16 @@ Public Class Doklad
             Database.Close(cm)
         End Try
     End Sub
+
+    ''' <summary>Forma uhrady dokladu (DOKLADY.ID_FormaUhrady); bez ni -1.</summary>
+    Public Shared Function IDPaymentType(ByVal IDDoklad As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT isnull(ID_FormaUhrady,-1) FROM DOKLADY WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDDoklad)
+            Return CInt(Val(cm.ExecuteScalar & ""))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -8,6 +8,8 @@ Namespace NETCore.Doklady.Prijate.Enums
         Dobropis_fa_prijata = 8
         OpravnyDanovyDoklad = 8
         Prijata_faktura = 1
+            ''' <summary>Vydejka (DOKLADY_Prijemky.ID_Typ, Warehouse.Enums.DruhPohybu.Vydejka).</summary>
+        Vydejka = 2
     End Enum
 
     ''' <summary>Jak seznam prijatych dokladu ukazuje polozky (027 Add_Polozka).</summary>

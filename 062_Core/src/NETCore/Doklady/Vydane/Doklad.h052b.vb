@@ -52,5 +52,34 @@ Partial Public Class Doklad
         If v Is Nothing OrElse IsDBNull(v) Then Return Today
         Return CDate(v)
     End Function
+
+    Partial Public Class CreateOptions
+        ''' <summary>Dopravni sluzba a jeji poddoprava dokladu (DOKLADY.ID_Doprava, ID_Doprava_Poddoprava).</summary>
+        Public IDDoprava As Integer = -1
+        Public IDDopravaPoddoprava As Integer = -1
+    End Class
+
+    ''' <summary>
+    ''' Udaje odberatele IDKontakt do dokladu ID v mene vydejky IDVydejka a z vydejky jeji dopravu a formu
+    ''' uhrady.
+    ''' </summary>
+    Public Shared Sub ImportInfoOdberatel_zVydejky(ByVal ID As Integer, ByVal IDKontakt As Integer, ByVal IDVydejka As Integer)
+        ImportInfoOdberatel(ID, IDKontakt, Warehouse.Vydejka.IDMenaCizi(IDVydejka))
+        Dim cm As New SqlCommand("UPDATE DOKLADY SET ID_Doprava=(SELECT ID_Doprava FROM DOKLADY_Prijemky WHERE ID=@V), " &
+                                 "ID_FormaUhrady=isnull((SELECT ID_FormaUhrady FROM DOKLADY_Prijemky WHERE ID=@V), ID_FormaUhrady) WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@V", IDVydejka)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>Udaje prijemce vydejky IDVydejka do dokladu ID.</summary>
+    Public Shared Sub ImportInfoPrijemce_zVydejky(ByVal ID As Integer, ByVal IDVydejka As Integer)
+        Dim IDPrijemce As Integer = Warehouse.Vydejka.IDPrijemce(IDVydejka)
+        If IDPrijemce > 0 Then ImportInfoPrijemce(ID, IDPrijemce, Warehouse.Vydejka.IDMenaCizi(IDVydejka))
+    End Sub
 End Class
 End Namespace

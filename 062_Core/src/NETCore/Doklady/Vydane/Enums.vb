@@ -44,6 +44,10 @@ Namespace NETCore.Doklady.Vydane.Enums
         PokladniDoklad = 6
         ''' <summary>Opravny doklad (korekce).</summary>
         Korekce = 8
+            ''' <summary>Bezna faktura a zalohova faktura, jak je vystavuje automaticka fakturace vydejek.</summary>
+        Klasicka = 1
+        Zalohova = 2
+        FakturaZalohova = 2
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
@@ -67,6 +71,9 @@ Namespace NETCore.Doklady.Vydane.Enums
         Bez_DPH = bezDani
         S_Dani = sDani
         Bez_Dane = bezDani
+            ''' <summary>Ceny faktury z vydejek: nakupni (bezne) nebo vlastni (rucne zadane).</summary>
+        NakupniCeny = 0
+        VlastniCeny = 2
     End Enum
 
     Public Enum VychoziTiskopisy
@@ -75,6 +82,13 @@ Namespace NETCore.Doklady.Vydane.Enums
         ''' <summary>Vydejka (dodaci list) a vydejka v cizi mene (052 Tisk_Vydejka).</summary>
         VydejkaDodaciList = 28
         VydejkaAN = 29
+            ''' <summary>Tiskopisy automaticke fakturace (faktura, faktura s cenami, zalohova, soupisky).</summary>
+        FakturaVydana = 30
+        DokladVydejFaktura = 30
+        FakturaVydana_Scenami = 31
+        ZalohovaFakturaVydana = 32
+        Fanout = 33
+        FanoutZF = 34
     End Enum
 
     ''' <summary>Ceny dokladu (DOKLADY.TypCeny): s dani nebo bez dane.</summary>
