@@ -1,7 +1,7 @@
 ' Stand-in for members of the Infragistics tree (Infragistics.Win.UltraWinTree: column sets and
 ' their label layout, node overrides), the track bar's click action, the combo editor's checked
 ' list settings and the explorer bar group's item settings, written from what 052's delivery-note,
-' receipt and invoicing screens call. Layout values are kept; the tree shows its root column set.
+' receipt and invoicing screens call (and the list view's items added by key, its first selected item). Layout values are kept; the tree shows its root column set.
 Imports System.Windows.Forms
 
 Namespace Infragistics.Win
@@ -82,6 +82,12 @@ Namespace Infragistics.Win.UltraWinListView
         ''' <summary>Adds an item with the given key and no value.</summary>
         Public Function Add(key As String) As UltraListViewItem
             Return Add(key, Nothing)
+        End Function
+    End Class
+    Partial Public Class SelectedItemsCollection
+        ''' <summary>The first selected item.</summary>
+        Public Function First() As UltraListViewItem
+            Return Me(0)
         End Function
     End Class
 End Namespace

@@ -140,6 +140,7 @@ Public Module Print
     Public Enum ExportItemsType
         Doklad = 1
         Vydejka = 2
+        Vydejky = 2
     End Enum
 
     ''' <summary>

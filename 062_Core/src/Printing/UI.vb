@@ -213,5 +213,10 @@ Public Module UI
     Public Sub PrintDialog(ByVal ID_Skupina As Integer, ByVal ID As Object, ByVal Nazev As String, ByVal Owner As IWin32Window, ByVal IDPartner As Integer)
         PrintDialog(ID_Skupina, CStr(ID & ""), Nazev, TryCast(Owner, Form), IDPartner)
     End Sub
+
+    ''' <summary>Jako GetList_AvailableDocs2 bez zakladniho a partnerova tiskopisu: vybere se prvni tiskopis skupiny.</summary>
+    Public Sub GetList_AvailableDocs2(ByVal ID_Skupina As Integer, ByVal Combo As UltraComboEditor)
+        GetList_AvailableDocs(ID_Skupina, Combo)
+    End Sub
 End Module
 End Namespace

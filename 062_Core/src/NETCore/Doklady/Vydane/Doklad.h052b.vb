@@ -81,5 +81,18 @@ Partial Public Class Doklad
         Dim IDPrijemce As Integer = Warehouse.Vydejka.IDPrijemce(IDVydejka)
         If IDPrijemce > 0 Then ImportInfoPrijemce(ID, IDPrijemce, Warehouse.Vydejka.IDMenaCizi(IDVydejka))
     End Sub
+
+    ''' <summary>ID vydaneho dokladu s cislem Cislo (DOKLADY.Cislo_Dokladu); -1 zadny.</summary>
+    Public Shared Function IDDokladu(ByVal Cislo As Object) As Integer
+        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM DOKLADY WHERE Cislo_Dokladu=@Cislo AND ID_TypDokladu=@Typ ORDER BY ID DESC", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Cislo", Cislo & "")
+            cm.Parameters.AddWithValue("@Typ", CInt(Enums.Typy.Vydane))
+            Dim v As Object = cm.ExecuteScalar
+            Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

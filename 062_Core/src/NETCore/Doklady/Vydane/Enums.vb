@@ -82,6 +82,8 @@ Namespace NETCore.Doklady.Vydane.Enums
         ''' <summary>Vydejka (dodaci list) a vydejka v cizi mene (052 Tisk_Vydejka).</summary>
         VydejkaDodaciList = 28
         VydejkaAN = 29
+        VYDEJKA_2005 = 28
+        ZAHRANI_VYDEJKA_2005 = 29
             ''' <summary>Tiskopisy automaticke fakturace (faktura, faktura s cenami, zalohova, soupisky).</summary>
         FakturaVydana = 30
         DokladVydejFaktura = 30
