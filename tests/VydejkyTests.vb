@@ -179,6 +179,33 @@ Public Class VydejkyTests
         Assert.False(Core.NETCore.Warehouse.Vydejka.Storno(ID, "znovu", True))
         Assert.Equal(10.0, Stav(K1))
     End Sub
+
+    ''' <summary>Without a reason Vydejka_Storno says so and stays open; the note stays issued.</summary>
+    <Fact>
+    Public Sub VydejkaStorno_RefusesACancellationWithoutReason()
+        Dim K1 = Karta("T052B-R1", 3)
+        Dim ID = Vydejka(K1, Karta("T052B-R2", 3))
+        Dim Zpravy As New List(Of String)
+        Using Frm As New IxleZa.Vydej.Vydejka_Storno(ID, True)
+            Frm.Show()
+            Using Tick As New Timer With {.Interval = 100}
+                AddHandler Tick.Tick, Sub()
+                                          Dim Dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(d) d.Visible AndAlso d.Modal)
+                                          If Dlg Is Nothing Then Return
+                                          Zpravy.Add(Dlg.GetType.Name)
+                                          Dlg.Close()
+                                      End Sub
+                Tick.Start()
+                Find(Of Ixleza.Controls.IStandardButton)(Frm, "BtnOK").PerformClick()
+                Tick.Stop()
+            End Using
+            Application.DoEvents()
+            Assert.True(Frm.Visible)
+        End Using
+        Assert.Single(Zpravy)
+        Assert.Equal(1.0, Stav(K1))
+        Assert.Equal(0, CInt(Value("SELECT isnull(Je_Storno,0) FROM DOKLADY_Prijemky WHERE ID=@ID", ID)))
+    End Sub
 #End Region
 
 #Region "Automatic invoicing"
