@@ -137,5 +137,85 @@ Public Module Print
         Report.ExportToDisk(Soubor)
         Return Soubor
     End Function
+
+    ''' <summary>Doklady, jejichz polozky CreateExportItems vyvazi.</summary>
+    Public Enum ExportItemsType
+        Doklad = 1
+        Vydejka = 2
+        Vydejky = 2
+    End Enum
+
+    ''' <summary>
+    ''' Vyvede polozky dokladu nebo vydejky ID (kod, mnozstvi, cena za MJ a celkem po sleve) do
+    ''' souboru v docasne slozce jako text oddeleny strednikem (u CSV_delimiter_tab tabulatorem), s radkem
+    ''' hlavicky, kdyz S_Hlavickou nebo format s hlavickou; vraci cestu k souboru. Nazev: jmeno souboru
+    ''' (prazdne = dle dokladu).
+    ''' </summary>
+    Public Function CreateExportItems(ByVal ID As Integer, ByVal Typ As ExportItemsType, ByVal Format As NETCore.Exporting.DataExporter.ExportType, ByVal S_Hlavickou As Boolean, ByVal Nazev As String) As String
+        Dim Oddelovac As String = If(Format = NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_tab, vbTab, ";")
+        If Trim(Nazev) = "" Then Nazev = If(Typ = ExportItemsType.Vydejka, "Vydejka_", "Doklad_") & ID
+        Dim Soubor As String = System.IO.Path.Combine(System.IO.Path.GetTempPath, Nazev & ".csv")
+        Dim cm As New SqlCommand("SELECT P.Kod_Zbozi, D.Mnozstvi_Vydej, D.Cena_MJ_PoSleve, D.Cena_Celkem_PoSleve FROM DOKLADY_Polozky D LEFT JOIN SKLAD_Produkty P ON P.ID=D.ID_Produkt WHERE " &
+                                 If(Typ = ExportItemsType.Vydejka, "D.ID_Prijemka", "D.ID_Doklad") & "=@ID ORDER BY D.ID", Global.Core.NETCore.Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            rd = cm.ExecuteReader
+            Using w As New System.IO.StreamWriter(Soubor, False, System.Text.Encoding.UTF8)
+                If S_Hlavickou OrElse Format = NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_semicolon_with_header_rows Then
+                    w.WriteLine(String.Join(Oddelovac, {"Kod", "Mnozstvi", "Cena MJ", "Cena celkem"}))
+                End If
+                While rd.Read
+                    w.WriteLine(String.Join(Oddelovac, {rd(0) & "", rd(1) & "", rd(2) & "", rd(3) & ""}))
+                End While
+            End Using
+        Finally
+            Global.Core.NETCore.Database.Close(rd, cm)
+        End Try
+        Return Soubor
+    End Function
+
+    ''' <summary>Jako PrintOnLocal; tiskne strany OdStrany az DoStrany (0, 0 = vsechny), ktere jdou do ulohy jako jeji kvalita tisku "Strany".</summary>
+    Public Function PrintOnLocal(ByVal DocID As Integer, ByVal Qry As String, ByVal Qry2 As String, ByVal Qry3 As String, ByVal Qry4 As String, ByVal Qry5 As String, ByVal Printer As String, ByVal Copies As Integer, ByVal Type As QryType, ByVal DocName As String, ByVal OdStrany As Integer, ByVal DoStrany As Integer) As Boolean
+        Return Print(DocID, DocName, Qry, Qry2, Qry3, Qry4, Qry5, "", Printer, Copies, If(OdStrany > 0, "Strany " & OdStrany & "-" & DoStrany, ""))
+    End Function
+
+    ''' <summary>
+    ''' Pocet stran sestavy DocID s vyberem Qry: stand-in sestav tiskne radek na radek, strana ma RadkuNaStranu
+    ''' radku; sestava bez radku ma jednu stranu.
+    ''' </summary>
+    Public Function GetReportTotalPageCount(ByVal DocID As Integer, ByVal Qry As String, ByVal Qry2 As String, ByVal Qry3 As String, ByVal Qry4 As String, ByVal Qry5 As String, ByVal Type As QryType) As Integer
+        Const RadkuNaStranu As Integer = 60
+        Dim Report = IO.GetReport(DocID)
+        Try
+            Report.RecordSelectionFormula = Qry
+            Return Math.Max(1, CInt(Math.Ceiling(Report.GetData.Rows.Count / RadkuNaStranu)))
+        Finally
+            Report.Close()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Zapise paragon IDDoklad (vydany doklad) do fiskalniho modulu FM520: prikaz PARAGON s cislem a castkou
+    ''' dokladu; pri uspechu oznaci doklad jako vytisteny pres fiskal (DOKLADY.PrintedOnFiskal). Vraci stav pokladny.
+    ''' </summary>
+    Public Function PrintParagonOnFiskal_FM520(ByVal IDDoklad As Integer, ByVal Kopie As Boolean, ByVal Hotovost As Boolean, ByVal ZapsatUhradu As Boolean) As FM520Control.NavratovyStav
+        Dim c = Global.Core.NETCore.Doklady.UniversalController.Castka(IDDoklad)
+        Dim Linka As New FiskalniLinka(FM520_SerialPortSettings.LoadSerPortSettings)
+        Dim Stav As FM520Control.NavratovyStav
+        Try
+            Stav = Linka.Posli(If(Kopie, "KOPIE", "PARAGON"), IDDoklad, Global.Core.NETCore.Doklady.Vydane.Doklad.CisloDokladu(IDDoklad), CastkaPlatidla(If(Hotovost, "Hotovost", "PlatebniKarta"), c.Castka))
+        Finally
+            Linka.Close()
+        End Try
+        If Stav = FM520Control.NavratovyStav.OK_WithESC AndAlso Not Kopie Then
+            Using cn = Global.Core.NETCore.Database.Connection
+                Dim cm As New SqlCommand("UPDATE DOKLADY SET PrintedOnFiskal=1 WHERE ID=@ID", cn)
+                cm.Parameters.AddWithValue("@ID", IDDoklad)
+                cm.ExecuteNonQuery()
+            End Using
+        End If
+        Return Stav
+    End Function
 End Module
 End Namespace

@@ -738,6 +738,8 @@ Public Class Partner
         ' Jmena skupin, jak je uvadi tisk faktury (052); sloupec je podle prvniho jmena hodnoty.
         Invoices = Faktury
         DeliveryNotes = Vydejky
+        ''' <summary>Dodaci listy - vydejky, jak je tiskne 052 (Tisk_Vydejka).</summary>
+        DodacíListyVýdejky = 7
     End Enum
 
     Public Shared Property DefaultPrintReportForGroup(ByVal ID As Integer, ByVal Group As DefaultReportGroup) As Integer
@@ -825,10 +827,10 @@ Public Class Partner
         End Get
     End Property
 
-    ''' <summary>Prijemce zbozi partnera (ID_Prijemce); -1, kdyz neni nastaven.</summary>
+    ''' <summary>Prijemce zbozi partnera (ID_PrijemceZbozi); -1, kdyz neni nastaven.</summary>
     Public Shared ReadOnly Property IDPrijemce(ByVal ID As Integer, ByVal ForDate As Date) As Integer
         Get
-            Dim v As Integer = CInt(Val(Hodnota(ID, "ID_Prijemce") & ""))
+            Dim v As Integer = CInt(Val(Hodnota(ID, "ID_PrijemceZbozi") & ""))
             Return If(v > 0, v, -1)
         End Get
     End Property

@@ -48,6 +48,14 @@ Namespace NETCore.Doklady.Vydane.Enums
         Dobropisni_Faktura = DOB
         ''' <summary>Hodnotovy dodaci list od dodavatele (053 uzavreni objednavek).</summary>
         DlHodnoty = DodaciList
+        ''' <summary>Paragon jako pokladni doklad (hradi se pokladnim dokladem).</summary>
+        PokladniDoklad = 6
+        ''' <summary>Opravny doklad (korekce).</summary>
+        Korekce = 8
+        ''' <summary>Bezna faktura a zalohova faktura, jak je vystavuje automaticka fakturace vydejek.</summary>
+        Klasicka = 1
+        Zalohova = 2
+        FakturaZalohova = 2
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
@@ -75,6 +83,9 @@ Namespace NETCore.Doklady.Vydane.Enums
         Bez_Dane = bezDani
         SDPH = sDani
         BezDPH = bezDani
+        ''' <summary>Ceny faktury z vydejek: nakupni (bezne) nebo vlastni (rucne zadane).</summary>
+        NakupniCeny = 0
+        VlastniCeny = 2
     End Enum
 
     Public Enum VychoziTiskopisy
@@ -86,6 +97,18 @@ Namespace NETCore.Doklady.Vydane.Enums
         tiskFakturaSDPH = 4
         tiskFakturaProUcetni = 5
         Tisk_Zpětného_listu_Rekl = 27
+        ''' <summary>Vydejka (dodaci list) a vydejka v cizi mene (052 Tisk_Vydejka).</summary>
+        VydejkaDodaciList = 28
+        VydejkaAN = 29
+        VYDEJKA_2005 = 28
+        ZAHRANI_VYDEJKA_2005 = 29
+            ''' <summary>Tiskopisy automaticke fakturace (faktura, faktura s cenami, zalohova, soupisky).</summary>
+        FakturaVydana = 30
+        DokladVydejFaktura = 30
+        FakturaVydana_Scenami = 31
+        ZalohovaFakturaVydana = 32
+        Fanout = 33
+        FanoutZF = 34
     End Enum
 
     ''' <summary>Ceny dokladu (DOKLADY.TypCeny): s dani nebo bez dane.</summary>
