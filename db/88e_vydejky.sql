@@ -1,7 +1,6 @@
 -- 052 Vydej, delivery notes and receipts: the printing lists that the delivery cash desk
 -- (frmUhradaParagonu, Core Printing.PrintingLists) saves its ticked documents in for the print
--- dialog, and the deleted items list (DOKLADY_Polozky_Storno) that a document's cancellation fills
--- (Core Warehouse.Vydejka.CreateItem_DeletetedList_ByDocument) and ctlDeletedItems reads.
+-- dialog.
 CREATE TABLE PRINT_Seznamy (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Typ int NULL,
@@ -17,31 +16,10 @@ CREATE TABLE PRINT_Seznamy_Polozky (
 )
 GO
 
-CREATE TABLE DOKLADY_Polozky_Storno (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Polozka int NULL,
-    ID_Prijemka int NULL,
-    ID_Produkt int NULL,
-    ID_SkladKarta int NULL,
-    ID_Doklad int NULL,
-    ID_MJednotka int NULL,
-    ID_PolozkaZdroj int NULL,
-    Mnozstvi_Vydej float NULL,
-    Cena_MJ_Nakupni float NULL,
-    Cena_MJ_PoSleve float NULL,
-    Cena_Celkem_PoSleve float NULL,
-    Deleted_IDAction int NULL,
-    Deleted_Date datetime NULL,
-    Deleted_IDUzivatel int NULL
-)
-GO
-
 -- The delivery cash desk's list of unpaid issued documents (frmUhradaParagonu) reads the
 -- deposit amount and the cancellation date and reason of each document.
 ALTER TABLE DOKLADY ADD
-    Castka_Zaloha float NULL,
-    Je_Storno_Datum datetime NULL,
-    Je_Storno_Duvod nvarchar(255) NULL
+    Castka_Zaloha float NULL
 GO
 
 -- A delivery note's cancellation (Vydejka_Storno, Core Warehouse.Vydejka.Storno): when, by whom
@@ -64,12 +42,7 @@ ALTER TABLE DOKLADY_Prijemky ADD
 GO
 
 ALTER TABLE DOPRAVA_CIS_SeznamDoprav ADD
-    ID_FormaUhrady int NULL,
-    NeprovadetTiskNL int NULL
-GO
-
-ALTER TABLE DOPRAVA_CIS_SkupinyDoprav ADD
-    GenerovatNakladovyList int NULL
+    ID_FormaUhrady int NULL
 GO
 
 -- A partner's default report for delivery notes as 052's print asks for it
@@ -95,11 +68,6 @@ GO
 
 ALTER TABLE DOKLADY_Polozky ADD
     ID_PolozkaZdroj int NULL
-GO
-
-ALTER TABLE DOPRAVA_CIS_SeznamDoprav ADD
-    Tiskopis_ID_Stitek int NULL,
-    Tisknout_Stitek int NULL
 GO
 
 CREATE TABLE AUTOMAT_Polozky_Dopravy (

@@ -40,7 +40,6 @@ ALTER TABLE OBJEDNAVKY_Polozky ADD
     Cena_Celkem float NULL,
     Mnozstvi_Zakaznici float NULL,
     Mnozstvi_Odecet float NULL,
-    Mnozstvi_Expedovat float NULL,
     Objednano float NULL,
     QTY_Finished float NULL,
     Termin datetime NULL,

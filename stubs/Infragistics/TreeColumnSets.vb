@@ -78,12 +78,6 @@ Namespace Infragistics.Win.UltraWinExplorerBar
 End Namespace
 
 Namespace Infragistics.Win.UltraWinListView
-    Partial Public Class ItemsCollection
-        ''' <summary>Adds an item with the given key and no value.</summary>
-        Public Function Add(key As String) As UltraListViewItem
-            Return Add(key, Nothing)
-        End Function
-    End Class
     Partial Public Class SelectedItemsCollection
         ''' <summary>The first selected item.</summary>
         Public Function First() As UltraListViewItem

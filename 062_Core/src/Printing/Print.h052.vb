@@ -30,11 +30,6 @@ Partial Public Module Print
         End Using
     End Function
 
-    ''' <summary>Co se z dokladu exportuje do prilohy (CreateExportItems): jeho polozky.</summary>
-    Public Enum ExportItemsType
-        qryItems = 0
-    End Enum
-
     ''' <summary>
     ''' Polozky dokladu IDDoklad (kod, nazev, mnozstvi, ceny) do docasneho souboru: XML pro formaty
     ''' XML, jinak text oddeleny strednikem (s hlavickou, je-li SHlavickou). Vraci cestu k souboru.

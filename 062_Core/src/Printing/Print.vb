@@ -140,6 +140,8 @@ Public Module Print
 
     ''' <summary>Doklady, jejichz polozky CreateExportItems vyvazi.</summary>
     Public Enum ExportItemsType
+        ''' <summary>Polozky vydaneho dokladu (tisk faktury 052).</summary>
+        qryItems = 0
         Doklad = 1
         Vydejka = 2
         Vydejky = 2
@@ -173,11 +175,6 @@ Public Module Print
             Global.Core.NETCore.Database.Close(rd, cm)
         End Try
         Return Soubor
-    End Function
-
-    ''' <summary>Jako PrintOnLocal; tiskne strany OdStrany az DoStrany (0, 0 = vsechny), ktere jdou do ulohy jako jeji kvalita tisku "Strany".</summary>
-    Public Function PrintOnLocal(ByVal DocID As Integer, ByVal Qry As String, ByVal Qry2 As String, ByVal Qry3 As String, ByVal Qry4 As String, ByVal Qry5 As String, ByVal Printer As String, ByVal Copies As Integer, ByVal Type As QryType, ByVal DocName As String, ByVal OdStrany As Integer, ByVal DoStrany As Integer) As Boolean
-        Return Print(DocID, DocName, Qry, Qry2, Qry3, Qry4, Qry5, "", Printer, Copies, If(OdStrany > 0, "Strany " & OdStrany & "-" & DoStrany, ""))
     End Function
 
     ''' <summary>

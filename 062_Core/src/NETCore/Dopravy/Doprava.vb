@@ -94,42 +94,5 @@ Public Class Doprava
         End Try
     End Function
 
-    ''' <summary>Dopravni sluzba IDSkupina ma pri tisku vydejky vystavit nakladovy list (GenerovatNakladovyList = 1).</summary>
-    Public Shared Function PackingListGenerate(ByVal IDSkupina As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT GenerovatNakladovyList FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDSkupina)
-            Return Val(cm.ExecuteScalar & "") = 1
-        Finally
-            Database.Close(cm)
-        End Try
-    End Function
-
-    Private Shared Function SloupecDopravy(ByVal Sloupec As String, ByVal IDDoprava As Integer) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM DOPRAVA_CIS_SeznamDoprav WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDDoprava)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
-    End Function
-
-    ''' <summary>Tiskopis nakladoveho listu dopravy IDDoprava (Tiskopis_ID); -1 zadny.</summary>
-    Public Shared Function IDReport(ByVal IDDoprava As Integer) As Integer
-        Dim v As Object = SloupecDopravy("Tiskopis_ID", IDDoprava)
-        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
-    End Function
-
-    ''' <summary>Tiskopis postovni poukazky (slozenky) dopravy IDDoprava (Tiskopis_ID_Slozenka); -1 zadny.</summary>
-    Public Shared Function IDReportPostalOrder(ByVal IDDoprava As Integer) As Integer
-        Dim v As Object = SloupecDopravy("Tiskopis_ID_Slozenka", IDDoprava)
-        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
-    End Function
-
-    ''' <summary>Nazev dopravy IDDoprava (DOPRAVA_CIS_SeznamDoprav.NazevDopravy).</summary>
-    Public Shared Function NazevDopravy(ByVal IDDoprava As Integer) As String
-        Return Trim(SloupecDopravy("NazevDopravy", IDDoprava) & "")
-    End Function
 End Class
 End Namespace

@@ -11,25 +11,30 @@ Partial Public Class PokladniDoklad
         Rozvoz = 2
         KnihaJizd = 3
         Dobirka_Predana_Poistovne = 4
+        Standardni = 1
     End Enum
 
     ''' <summary>
-    ''' Vytvori prijmovy pokladni doklad (DOKLADY_PrijmoveDoklady) k vydanemu dokladu IDDoklad na jeho
-    ''' odberatele (prijem, ID_Druh 1), na Castka (0 = zbyva uhradit) v mene dokladu, s cislem z rady prijmovych
-    ''' pokladnich dokladu (pro kazdou radu Rada).
+    ''' Vytvori pokladni doklad (DOKLADY_PrijmoveDoklady) k vydanemu dokladu IDDoklad na jeho
+    ''' odberatele, na Castka (0 = zbyva uhradit, u zaporneho dokladu zaporne) v mene dokladu: kladna
+    ''' castka je prijem (ID_Druh 1, rada prijmovych), zaporna vydej (ID_Druh 2, rada vydajovych
+    ''' pokladnich dokladu).
     ''' S Uhradit zapise i uhradu dokladu timto pokladnim dokladem. Vraci ID pokladniho dokladu; -1,
     ''' kdyz neni co uhradit.
     ''' </summary>
     Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Rada As TypRadyPD, ByVal Uhradit As Boolean, Optional ByVal Castka As Double = 0, Optional ByVal IDPokladna As Integer = -1) As Integer
         Dim c = Doklady.UniversalController.Castka(IDDoklad)
-        If Castka = 0 Then Castka = c.Castka_ZbyvaUhradit_Cizi
-        If Castka = 0 Then Return -1
+        If Castka = 0 Then Castka = Math.Sign(c.Castka) * c.Castka_ZbyvaUhradit_Cizi
+        If Math.Abs(Castka) < 0.005 Then Return -1
+        Dim Druh As Enums.TypPohybu = If(Castka > 0, Enums.TypPohybu.Prijem, Enums.TypPohybu.Vydej)
+        Castka = Math.Abs(Castka)
         Dim IDMena As Integer = If(c.IDMenaCizi > 0, c.IDMenaCizi, c.IDMena)
         Dim Cmd As New SqlCommand("INSERT INTO DOKLADY_PrijmoveDoklady (ID_Kontakt, Cislo, Castka, Castka_Cela, Castka_Hal, Castka_Zakladni, Kurz, ID_Druh, ID_Mena, ID_MenaZakladni, ID_Doklad, ID_Uzivatel, ID_TypOdberatele, ID_Zamestnanec, Datum, Je_Storno, Ucel, Poznamka) " &
-                                  "SELECT ID_Kontakt, @Cislo, @Castka, @Castka, 0, @Castka * @Kurz, @Kurz, 1, @Mena, ID_Mena, ID, @Uzivatel, 0, -1, getdate(), 0, Cislo_Dokladu, '' FROM DOKLADY WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
+                                  "SELECT ID_Kontakt, @Cislo, @Castka, @Castka, 0, @Castka * @Kurz, @Kurz, @Druh, @Mena, ID_Mena, ID, @Uzivatel, 0, -1, getdate(), 0, Cislo_Dokladu, '' FROM DOKLADY WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
         Dim ID As Integer
         Try
-            Cmd.Parameters.AddWithValue("@Cislo", DocumentSeries.Series.GetFinalSeries(Session, DocumentSeries.Enums.DocumentType.IncomeSaleDoc).Number)
+            Cmd.Parameters.AddWithValue("@Cislo", DocumentSeries.Series.GetFinalSeries(Session, If(Druh = Enums.TypPohybu.Prijem, DocumentSeries.Enums.DocumentType.IncomeSaleDoc, DocumentSeries.Enums.DocumentType.D11_9)).Number)
+            Cmd.Parameters.AddWithValue("@Druh", CInt(Druh))
             Cmd.Parameters.AddWithValue("@Castka", Castka)
             Cmd.Parameters.AddWithValue("@Kurz", c.Kurz)
             Cmd.Parameters.AddWithValue("@Mena", IDMena)
@@ -40,7 +45,7 @@ Partial Public Class PokladniDoklad
             Database.Close(Cmd)
         End Try
         If ID < 1 Then Return -1
-        If Uhradit Then Core.Uhrady.Uhrada.Create(IDDoklad, ID, Payments.Enums.PaymentDocTypes.Receipt, Payments.Enums.PaymentMethods.Cash, IDMena, Castka, Now, "", True, c.Kurz, True)
+        If Uhradit Then Core.Uhrady.Uhrada.Create(IDDoklad, ID, If(Druh = Enums.TypPohybu.Prijem, Payments.Enums.PaymentDocTypes.Receipt, Payments.Enums.PaymentDocTypes.Vydajovy), Payments.Enums.PaymentMethods.Cash, IDMena, Castka, Now, "", True, c.Kurz, True)
         Return ID
     End Function
 

@@ -221,26 +221,6 @@ Public Class Vydejka
     End Sub
 
     ''' <summary>
-    ''' Zapise polozky vydaneho dokladu IDDoklad do seznamu odstranenych polozek (DOKLADY_Polozky_Storno)
-    ''' s datem a uzivatelem, pred stornem dokladu. True, kdyz se zapis podaril.
-    ''' </summary>
-    Public Shared Function CreateItem_DeletetedList_ByDocument(ByVal IDDoklad As Integer) As Boolean
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky_Storno (ID_Polozka, ID_Prijemka, ID_Produkt, ID_SkladKarta, ID_Doklad, ID_MJednotka, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Deleted_Date, Deleted_IDUzivatel) " &
-                                 "SELECT ID, ID_Prijemka, ID_Produkt, ID_SkladKarta, ID_Doklad, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, getdate(), @U FROM DOKLADY_Polozky WHERE ID_Doklad=@Doklad", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@U", CurrentConnection.mdCurrent.User.ID)
-            cm.Parameters.AddWithValue("@Doklad", IDDoklad)
-            cm.ExecuteNonQuery()
-            Return True
-        Catch ex As Exception
-            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
-            Return False
-        Finally
-            Database.Close(cm)
-        End Try
-    End Function
-
-    ''' <summary>
     ''' Stornuje vydejku ID: zapise storno (Je_Storno, datum, uzivatel, duvod) a s VratitNaSklad vrati
     ''' vydane mnozstvi jejich polozek na skladove karty. Stornovanou vydejku znovu nestornuje; vraci True,
     ''' kdyz storno zapsal.

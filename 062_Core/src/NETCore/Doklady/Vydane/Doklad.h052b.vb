@@ -20,11 +20,6 @@ Partial Public Class Doklad
         Return CInt(Val(Udaj("SELECT isnull(ID_Provereni,0) FROM DOKLADY WHERE ID=@ID", ID) & ""))
     End Function
 
-    ''' <summary>Doklad je sam stornovacim dokladem (DOKLADY.StornoDoklad).</summary>
-    Public Shared Function StornoDocument(ByVal ID As Integer) As Boolean
-        Return Val(Udaj("SELECT isnull(StornoDoklad,0) FROM DOKLADY WHERE ID=@ID", ID) & "") <> 0
-    End Function
-
     ''' <summary>K dokladu je vystaven stornovaci doklad (doklad s ID_OriginDocument = ID a StornoDoklad).</summary>
     Public Shared Function HasStorno(ByVal ID As Integer) As Boolean
         Return Val(Udaj("SELECT count(*) FROM DOKLADY WHERE ID_OriginDocument=@ID AND isnull(StornoDoklad,0)<>0", ID) & "") > 0

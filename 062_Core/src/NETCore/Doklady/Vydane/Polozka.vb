@@ -130,43 +130,5 @@ Public Class Polozka
         End Try
     End Function
 
-    ''' <summary>
-    ''' Prida k polozkam dokladu IDDoklad retezene sluzby jejich produktu (Core.Shared Produkt.ChainedItems),
-    ''' ktere doklad jeste nema: s mnozstvim nadrazene polozky a retezenou cenou, navazane pres ID_PolozkaZdroj.
-    ''' Vraci pocet pridanych polozek.
-    ''' </summary>
-    Public Shared Function AddChainedItems(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer) As Integer
-        Dim Polozky As New List(Of Tuple(Of Integer, Integer, Double))
-        Dim cm As New SqlCommand("SELECT ID, ID_Produkt, isnull(Mnozstvi_Vydej,0) AS Mnozstvi FROM DOKLADY_Polozky P WHERE ID_Doklad=@ID AND ID_Produkt>0 " &
-                                 "AND NOT EXISTS (SELECT 1 FROM DOKLADY_Polozky C WHERE C.ID_PolozkaZdroj=P.ID)", Database.Connection)
-        Dim rd As SqlDataReader = Nothing
-        Try
-            cm.Parameters.AddWithValue("@ID", IDDoklad)
-            rd = cm.ExecuteReader
-            While rd.Read
-                Polozky.Add(Tuple.Create(CInt(rd("ID")), CInt(rd("ID_Produkt")), Database.cSysnum(rd("Mnozstvi") & "")))
-            End While
-        Finally
-            Database.Close(rd, cm)
-        End Try
-        Dim Pocet As Integer = 0
-        For Each p In Polozky
-            If p.Item3 <= 0 OrElse Not Core.Shared.NETCore.Produkty.Produkt.HasChainedItems(p.Item2, False) Then Continue For
-            For Each Item As Core.Shared.NETCore.Produkty.Produkt.ChainedItem In Core.Shared.NETCore.Produkty.Produkt.ChainedItems(p.Item2, False)
-                If Item.IDTyp <> InterfaceDefinition.Produkty.Enums.TypKarty.Sluzba Then Continue For
-                Dim ci As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Produkt, ID_PolozkaZdroj, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve) VALUES (@D, @P, @Z, @M, @C, @C, @Celkem)", Database.Connection)
-                ci.Parameters.AddWithValue("@D", IDDoklad)
-                ci.Parameters.AddWithValue("@P", Item.IDProdukt)
-                ci.Parameters.AddWithValue("@Z", p.Item1)
-                ci.Parameters.AddWithValue("@M", p.Item3)
-                ci.Parameters.AddWithValue("@C", Item.Cena)
-                ci.Parameters.AddWithValue("@Celkem", Item.Cena * p.Item3)
-                ci.ExecuteNonQuery()
-                Database.Close(ci)
-                Pocet += 1
-            Next
-        Next
-        Return Pocet
-    End Function
 End Class
 End Namespace
