@@ -27,6 +27,7 @@ Partial Public Class PokladniDoklad
         If Castka = 0 Then Castka = Math.Sign(c.Castka) * c.Castka_ZbyvaUhradit_Cizi
         If Math.Abs(Castka) < 0.005 Then Return -1
         Dim Druh As Enums.TypPohybu = If(Castka > 0, Enums.TypPohybu.Prijem, Enums.TypPohybu.Vydej)
+        Dim CastkaUhrady As Double = Castka
         Castka = Math.Abs(Castka)
         Dim IDMena As Integer = If(c.IDMenaCizi > 0, c.IDMenaCizi, c.IDMena)
         Dim Cmd As New SqlCommand("INSERT INTO DOKLADY_PrijmoveDoklady (ID_Kontakt, Cislo, Castka, Castka_Cela, Castka_Hal, Castka_Zakladni, Kurz, ID_Druh, ID_Mena, ID_MenaZakladni, ID_Doklad, ID_Uzivatel, ID_TypOdberatele, ID_Zamestnanec, Datum, Je_Storno, Ucel, Poznamka) " &
@@ -45,7 +46,7 @@ Partial Public Class PokladniDoklad
             Database.Close(Cmd)
         End Try
         If ID < 1 Then Return -1
-        If Uhradit Then Core.Uhrady.Uhrada.Create(IDDoklad, ID, If(Druh = Enums.TypPohybu.Prijem, Payments.Enums.PaymentDocTypes.Receipt, Payments.Enums.PaymentDocTypes.Vydajovy), Payments.Enums.PaymentMethods.Cash, IDMena, Castka, Now, "", True, c.Kurz, True)
+        If Uhradit Then Core.Uhrady.Uhrada.Create(IDDoklad, ID, If(Druh = Enums.TypPohybu.Prijem, Payments.Enums.PaymentDocTypes.Receipt, Payments.Enums.PaymentDocTypes.Vydajovy), Payments.Enums.PaymentMethods.Cash, IDMena, CastkaUhrady, Now, "", True, c.Kurz, True)
         Return ID
     End Function
 
