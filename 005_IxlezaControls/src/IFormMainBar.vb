@@ -917,6 +917,8 @@ Public Class IFormMainBar
         ' Statistiky (041): vlastni interval (editory data se nenastavuji), mesic.
         Interval = 0
         Mesic = LastMonth
+        ' 008's import designers: no preset range.
+        Normal = 0
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -69,4 +69,6 @@ Public Enum SearchOptions
     CodeAndDes = StartWith
     ' Full-like search of 039's asset list: the stored value contains the entered value.
     Fulllike = Contains
+    ' 008's import designers: search by name, as the bar's default.
+    Name = StartWith
 End Enum

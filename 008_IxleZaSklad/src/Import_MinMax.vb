@@ -10,7 +10,7 @@ Public Class Import_MinMax
 
     Public Sub New()
         InitializeComponent()
-        Call Partneri.Dodavatel.UI.GetList_Dodavatele(cboDodavatel, -1, True, True)
+        Call NETCore.Partneri.Dodavatel.UI.GetList_Dodavatele(cboDodavatel, -1, True, True)
         Call Warehouse.UI.SeznamSkladu(cboSklad, New Warehouse.UI.WarehouseListOptions With {.SelectID = CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad})
         Loaded = True
         Call SetProgress()
@@ -102,7 +102,7 @@ Public Class Import_MinMax
                             If IDKarta > 0 Then
                                 Warehouse.SkladoveKarty.Karta.SetMinimumMaximum(IDKarta, Min, Max, GlobalEnums.ChangeHistorySourceType.Import)
                                 If chkLockMinMax.Checked Then
-                                    Warehouse.SkladoveKarty.Karta.LockMinMax(IDKarta) = New Warehouse.SkladoveKarty.Karta.MinMaxLock(True, DateTime.Now, "Locked by import", CurrentConnection.mdCurrent.User.ID, DateTime.MinValue)
+                                    Warehouse.SkladoveKarty.Karta.LockMinMax(IDKarta) = New Warehouse.SkladoveKarty.Karta.MinMaxLock(True, Date.Now, "Locked by import", CurrentConnection.mdCurrent.User.ID, Date.MinValue)
                                 End If
                             End If
                         End If
@@ -110,7 +110,7 @@ Public Class Import_MinMax
                         Warehouse.SkladoveKarty.Skupina.Minimum(IDSkupina, cboSklad.SelectedItem.DataValue) = Min
                         Warehouse.SkladoveKarty.Skupina.Maximum(IDSkupina, cboSklad.SelectedItem.DataValue) = Max
                         If chkLockMinMax.Checked Then
-                            Warehouse.SkladoveKarty.Skupina.LockMinMax(IDSkupina, cboSklad.SelectedItem.DataValue) = New Warehouse.SkladoveKarty.Skupina.MinMaxLock(True, DateTime.Now, "Locked by import", CurrentConnection.mdCurrent.User.ID, DateTime.MinValue)
+                            Warehouse.SkladoveKarty.Skupina.LockMinMax(IDSkupina, cboSklad.SelectedItem.DataValue) = New Warehouse.SkladoveKarty.Skupina.MinMaxLock(True, Date.Now, "Locked by import", CurrentConnection.mdCurrent.User.ID, Date.MinValue)
                         End If
                     End If
                 End If
@@ -197,11 +197,11 @@ Public Class Import_MinMax
         Try
 
             If e.Button.Key = "Refresh" Then
-                Call Partneri.Dodavatel.UI.GetList_Dodavatele(cboDodavatel, -1, True, True)
+                Call NETCore.Partneri.Dodavatel.UI.GetList_Dodavatele(cboDodavatel, -1, True, True)
             End If
 
             If e.Button.Key = "Open" Then
-                Call Partneri.Partner.GetNew.Open(cboDodavatel.SelectedItem.DataValue, Reflection.MethodBase.GetCurrentMethod.Module.Name.ToString() & "_" & Reflection.MethodBase.GetCurrentMethod.Name.ToString())
+                Call NETCore.Partneri.Partner.GetNew.Open(cboDodavatel.SelectedItem.DataValue, Reflection.MethodBase.GetCurrentMethod.Module.Name.ToString() & "_" & Reflection.MethodBase.GetCurrentMethod.Name.ToString())
             End If
         Catch ex As Exception
             Call ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())

@@ -23,9 +23,9 @@ Partial Class frmOtherStockPreview
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmOtherStockPreview))
-        Dim PagingInfo1 As IxleZa.Sklad.Core.IxleZaGrid.PagingInfo = New IxleZa.Sklad.Core.IxleZaGrid.PagingInfo
+        Dim PagingInfo1 As Core.IxleZaGrid.PagingInfo = New Core.IxleZaGrid.PagingInfo
         Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Me.Grd = New IxleZa.Sklad.Core.IxleZaGrid
+        Me.Grd = New Core.IxleZaGrid
         Me.Panel_Cancel = New System.Windows.Forms.Panel
         Me.UltraLabel1 = New Ixleza.Controls.ILabel
         Me.BtnStorno = New Ixleza.Controls.IStandardButton
@@ -70,7 +70,7 @@ Partial Class frmOtherStockPreview
         PagingInfo1.Rows = 0
         Me.Grd.Pager = PagingInfo1
         Me.Grd.PagerEnabled = False
-        Me.Grd.ProgressIndicator = IxleZa.Sklad.Core.IxleZaGrid.ProgressIndicatorType.Standard
+        Me.Grd.ProgressIndicator = Core.IxleZaGrid.ProgressIndicatorType.Standard
         Me.Grd.RowIndicatorCondition_Black = -1
         Me.Grd.RowIndicatorCondition_Blue = -1
         Me.Grd.RowIndicatorCondition_BlueDark = -1
@@ -185,7 +185,7 @@ Partial Class frmOtherStockPreview
         Me.ResumeLayout(False)
 
     End Sub
-    Public WithEvents Grd As IxleZa.Sklad.Core.IxleZaGrid
+    Public WithEvents Grd As Core.IxleZaGrid
     Friend WithEvents Panel_Cancel As System.Windows.Forms.Panel
     Friend WithEvents UltraLabel1 As Ixleza.Controls.ILabel
     Friend WithEvents BtnStorno As Ixleza.Controls.IStandardButton

@@ -118,5 +118,97 @@ Public Class Karta
         End Try
     End Function
 
+    ''' <summary>Zamek minima a maxima (kdo, kdy, proc a do kdy je nesmi prepsat import ani system).</summary>
+    Public Class MinMaxLock
+        Public HoldMin As Boolean
+        Public HoldMinDate As Date
+        Public HoldMinReason As String
+        Public HoldMinIDUser As Integer
+        Public HoldMinDateValid As Date
+
+        Public Sub New(ByVal HoldMin As Boolean, ByVal HoldMinDate As Date, ByVal HoldMinReason As String, ByVal HoldMinIDUser As Integer, ByVal HoldMinDateValid As Date)
+            Me.HoldMin = HoldMin
+            Me.HoldMinDate = HoldMinDate
+            Me.HoldMinReason = HoldMinReason
+            Me.HoldMinIDUser = HoldMinIDUser
+            Me.HoldMinDateValid = HoldMinDateValid
+        End Sub
+
+        Friend Shared Function Nacti(ByVal rd As SqlDataReader) As MinMaxLock
+            If Not rd.Read Then Return New MinMaxLock(False, Date.MinValue, "", -1, Date.MinValue)
+            Return New MinMaxLock(Val(rd("HoldMin") & "") <> 0, If(IsDBNull(rd("HoldMinDate")), Date.MinValue, CDate(rd("HoldMinDate"))), rd("HoldMinReason") & "",
+                                  CInt(Val(rd("HoldMinIDUser") & "")), If(IsDBNull(rd("HoldMinDateValid")), Date.MinValue, CDate(rd("HoldMinDateValid"))))
+        End Function
+
+        Friend Sub Parametry(ByVal cm As SqlCommand)
+            cm.Parameters.AddWithValue("@HoldMin", If(HoldMin, 1, 0))
+            cm.Parameters.AddWithValue("@HoldMinDate", HoldMinDate)
+            cm.Parameters.AddWithValue("@HoldMinReason", HoldMinReason & "")
+            cm.Parameters.AddWithValue("@HoldMinIDUser", HoldMinIDUser)
+            cm.Parameters.AddWithValue("@HoldMinDateValid", If(HoldMinDateValid = Date.MinValue, CObj(DBNull.Value), HoldMinDateValid))
+        End Sub
+    End Class
+
+    ''' <summary>Zamek minima a maxima karty (SKLAD_Karty.HoldMin...).</summary>
+    Public Shared Property LockMinMax(ByVal ID As Integer) As MinMaxLock
+        Get
+            Dim cm As New SqlCommand("SELECT HoldMin, HoldMinDate, HoldMinReason, HoldMinIDUser, HoldMinDateValid FROM SKLAD_Karty WHERE ID=@ID", Database.Connection)
+            Dim rd As SqlDataReader = Nothing
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                rd = cm.ExecuteReader
+                Return MinMaxLock.Nacti(rd)
+            Finally
+                Database.Close(rd, cm)
+            End Try
+        End Get
+        Set(ByVal Value As MinMaxLock)
+            Dim cm As New SqlCommand("UPDATE SKLAD_Karty SET HoldMin=@HoldMin, HoldMinDate=@HoldMinDate, HoldMinReason=@HoldMinReason, HoldMinIDUser=@HoldMinIDUser, HoldMinDateValid=@HoldMinDateValid WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                Value.Parametry(cm)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Nastavi minimum a maximum karty (Minimum_MJ, Maximum_MJ) a zapise zmenu do historie karty
+    ''' (SKLAD_Karty_ChangeHistory) se zpusobem Zdroj a prihlasenym uzivatelem.
+    ''' </summary>
+    Public Shared Sub SetMinimumMaximum(ByVal ID As Integer, ByVal Minimum As Double, ByVal Maximum As Double, ByVal Zdroj As GlobalEnums.ChangeHistorySourceType)
+        Dim cm As New SqlCommand("UPDATE SKLAD_Karty SET Minimum_MJ=@Min, Maximum_MJ=@Max WHERE ID=@ID; " &
+                                 "INSERT INTO SKLAD_Karty_ChangeHistory (ID_SkladKarta, Datum, ID_Uzivatel, New_Min, New_Max, ID_Zpusob) VALUES (@ID, getdate(), @IDUser, @Min, @Max, @Zpusob)", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@Min", Minimum)
+            cm.Parameters.AddWithValue("@Max", Maximum)
+            cm.Parameters.AddWithValue("@IDUser", CurrentConnection.mdCurrent.User.ID)
+            cm.Parameters.AddWithValue("@Zpusob", CInt(Zdroj))
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>Zjednodusene umisteni karty (jedna pozice jako text, SKLAD_Karty.Pozice_Zjednodusena).</summary>
+    Public Shared Property UmisteniZjednodusene(ByVal ID As Integer) As String
+        Get
+            Return Hodnota("SELECT Pozice_Zjednodusena FROM SKLAD_Karty WHERE ID=@ID", ID) & ""
+        End Get
+        Set(ByVal Value As String)
+            Dim cm As New SqlCommand("UPDATE SKLAD_Karty SET Pozice_Zjednodusena=@Pozice WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Pozice", Value & "")
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
+
 End Class
 End Namespace

@@ -58,5 +58,104 @@ Public Class Skupina
             Database.Close(cm)
         End Try
     End Function
+    ''' <summary>Zamek minima a maxima skupiny ve skladu (SKLAD_Produkty_MinMax.HOLDMIN...).</summary>
+    Public Class MinMaxLock
+        Inherits Karta.MinMaxLock
+        Public Sub New(ByVal HoldMin As Boolean, ByVal HoldMinDate As Date, ByVal HoldMinReason As String, ByVal HoldMinIDUser As Integer, ByVal HoldMinDateValid As Date)
+            MyBase.New(HoldMin, HoldMinDate, HoldMinReason, HoldMinIDUser, HoldMinDateValid)
+        End Sub
+    End Class
+
+    ''' <summary>Minimum skupiny IDSkupina ve skladu IDSklad (SKLAD_Produkty_MinMax.MJ_Min).</summary>
+    Public Shared Property Minimum(ByVal IDSkupina As Integer, ByVal IDSklad As Integer) As Double
+        Get
+            Return Database.cSysnum(MinMaxHodnota("MJ_Min", IDSkupina, IDSklad) & "")
+        End Get
+        Set(ByVal Value As Double)
+            MinMaxZapsat("MJ_Min=@Hodnota", IDSkupina, IDSklad, Sub(cm) cm.Parameters.AddWithValue("@Hodnota", Value))
+        End Set
+    End Property
+
+    ''' <summary>Maximum skupiny IDSkupina ve skladu IDSklad (SKLAD_Produkty_MinMax.MJ_Max).</summary>
+    Public Shared Property Maximum(ByVal IDSkupina As Integer, ByVal IDSklad As Integer) As Double
+        Get
+            Return Database.cSysnum(MinMaxHodnota("MJ_Max", IDSkupina, IDSklad) & "")
+        End Get
+        Set(ByVal Value As Double)
+            MinMaxZapsat("MJ_Max=@Hodnota", IDSkupina, IDSklad, Sub(cm) cm.Parameters.AddWithValue("@Hodnota", Value))
+        End Set
+    End Property
+
+    ''' <summary>Zamek minima a maxima skupiny ve skladu.</summary>
+    Public Shared Property LockMinMax(ByVal IDSkupina As Integer, ByVal IDSklad As Integer) As Karta.MinMaxLock
+        Get
+            Dim cm As New SqlCommand("SELECT HOLDMIN as HoldMin, HoldMinDate, HoldMinReason, HoldMinIDUser, HoldMinDateValid FROM SKLAD_Produkty_MinMax WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad", Database.Connection)
+            Dim rd As SqlDataReader = Nothing
+            Try
+                cm.Parameters.AddWithValue("@Skupina", IDSkupina)
+                cm.Parameters.AddWithValue("@Sklad", IDSklad)
+                rd = cm.ExecuteReader
+                Return Karta.MinMaxLock.Nacti(rd)
+            Finally
+                Database.Close(rd, cm)
+            End Try
+        End Get
+        Set(ByVal Value As Karta.MinMaxLock)
+            MinMaxZapsat("HOLDMIN=@HoldMin, HoldMinDate=@HoldMinDate, HoldMinReason=@HoldMinReason, HoldMinIDUser=@HoldMinIDUser, HoldMinDateValid=@HoldMinDateValid", IDSkupina, IDSklad, AddressOf Value.Parametry)
+        End Set
+    End Property
+
+    Private Shared Function MinMaxHodnota(ByVal Sloupec As String, ByVal IDSkupina As Integer, ByVal IDSklad As Integer) As Object
+        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SKLAD_Produkty_MinMax WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
+            cm.Parameters.AddWithValue("@Sklad", IDSklad)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Zapise sloupce Nastaveni radku skupiny a skladu v SKLAD_Produkty_MinMax; chybejici radek nejdriv zalozi.</summary>
+    Private Shared Sub MinMaxZapsat(ByVal Nastaveni As String, ByVal IDSkupina As Integer, ByVal IDSklad As Integer, ByVal Parametry As Action(Of SqlCommand))
+        Dim cm As New SqlCommand("IF NOT EXISTS (SELECT ID FROM SKLAD_Produkty_MinMax WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad) " &
+                                 "INSERT INTO SKLAD_Produkty_MinMax (ID_Skupina, ID_Sklad, MJ_Min, MJ_Max, HOLDMIN) VALUES (@Skupina, @Sklad, 0, 0, 0); " &
+                                 "UPDATE SKLAD_Produkty_MinMax SET " & Nastaveni & " WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
+            cm.Parameters.AddWithValue("@Sklad", IDSklad)
+            Parametry(cm)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>Zjednodusene umisteni skupiny ve skladu (SKLAD_Karty_Skupiny_PoziceZ.Pozice).</summary>
+    Public Shared Property UmisteniZjednodusene(ByVal IDSkupina As Integer, ByVal IDSklad As Integer) As String
+        Get
+            Dim cm As New SqlCommand("SELECT Pozice FROM SKLAD_Karty_Skupiny_PoziceZ WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Skupina", IDSkupina)
+                cm.Parameters.AddWithValue("@Sklad", IDSklad)
+                Return cm.ExecuteScalar & ""
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+        Set(ByVal Value As String)
+            Dim cm As New SqlCommand("IF EXISTS (SELECT ID FROM SKLAD_Karty_Skupiny_PoziceZ WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad) " &
+                                     "UPDATE SKLAD_Karty_Skupiny_PoziceZ SET Pozice=@Pozice WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad " &
+                                     "ELSE INSERT INTO SKLAD_Karty_Skupiny_PoziceZ (ID_Skupina, ID_Sklad, Pozice) VALUES (@Skupina, @Sklad, @Pozice)", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Skupina", IDSkupina)
+                cm.Parameters.AddWithValue("@Sklad", IDSklad)
+                cm.Parameters.AddWithValue("@Pozice", Value & "")
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
 End Class
 End Namespace

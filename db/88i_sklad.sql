@@ -1,0 +1,42 @@
+-- 008 Sklad: the minimum and maximum of stock cards and of product groups per warehouse, their
+-- locks (Import_MinMax, frmMinMaxLock) and the card's change history (frmChangeHistory).
+ALTER TABLE SKLAD_Karty ADD
+    HoldMin int NULL,
+    HoldMinDate datetime NULL,
+    HoldMinReason nvarchar(255) NULL,
+    HoldMinIDUser int NULL,
+    HoldMinDateValid datetime NULL
+GO
+
+CREATE TABLE SKLAD_Karty_ChangeHistory (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_SkladKarta int NULL,
+    Datum datetime NULL,
+    ID_Uzivatel int NULL,
+    New_Min float NULL,
+    New_Max float NULL,
+    ID_Zpusob int NULL
+)
+GO
+
+CREATE TABLE SKLAD_Produkty_MinMax (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Skupina int NULL,
+    ID_Sklad int NULL,
+    MJ_Min float NULL,
+    MJ_Max float NULL,
+    MJ_Min1 float NULL,
+    MJ_Max1 float NULL,
+    MJ_Min2 float NULL,
+    MJ_Max2 float NULL,
+    MJ_Min3 float NULL,
+    MJ_Max3 float NULL,
+    MJ_Min4 float NULL,
+    MJ_Max4 float NULL,
+    HOLDMIN int NULL,
+    HoldMinDate datetime NULL,
+    HoldMinReason nvarchar(255) NULL,
+    HoldMinIDUser int NULL,
+    HoldMinDateValid datetime NULL
+)
+GO
