@@ -40,3 +40,10 @@ CREATE TABLE SKLAD_Produkty_MinMax (
     HoldMinDateValid datetime NULL
 )
 GO
+
+-- A supplier's variant of a group that Import_MinMax makes (Core.Shared Produkt.GetID with Create):
+-- its type and the user who made it.
+ALTER TABLE SKLAD_Produkty ADD
+    ID_Typ int NULL,
+    ID_Vytvoril int NULL
+GO

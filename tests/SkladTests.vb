@@ -35,7 +35,9 @@ Public Class SkladTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Value("DELETE FROM SKLAD_Karty_ChangeHistory WHERE ID_SkladKarta=@ID", Karta)
-        Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", Karta)
+        Value("DELETE FROM SKLAD_Karty_ChangeHistory WHERE ID_SkladKarta IN (SELECT SKLAD_Karty.ID FROM SKLAD_Karty JOIN SKLAD_Produkty ON SKLAD_Produkty.ID=SKLAD_Karty.ID_Produkt WHERE SKLAD_Produkty.ID_Parent=@ID)", Skupina)
+        Value("DELETE FROM SKLAD_Karty WHERE ID=@ID OR ID_Produkt IN (SELECT ID FROM SKLAD_Produkty WHERE ID_Parent=" & Skupina & ")", Karta)
+        Value("DELETE FROM SKLAD_Produkty WHERE ID_Parent=@ID", Skupina)
         Value("DELETE FROM SKLAD_Produkty_MinMax WHERE ID_Skupina=@ID", Skupina)
         Value("DELETE FROM SKLAD_Karty_Skupiny_PoziceZ WHERE ID_Skupina=@ID", Skupina)
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T008%'")
@@ -85,6 +87,16 @@ Public Class SkladTests
         Assert.Equal(1, CInt(Value("SELECT HoldMin FROM SKLAD_Karty WHERE ID=@ID", Karta)))
         ' The card's history tells the import (ID_Zpusob 1) and its new values.
         Assert.Equal(1, CInt(Value("SELECT count(*) FROM SKLAD_Karty_ChangeHistory WHERE ID_SkladKarta=@ID AND ID_Zpusob=1 AND New_Min=3 AND New_Max=8", Karta)))
+    End Sub
+
+    <Fact>
+    Public Sub ImportMinMax_MissingSupplierCardMadeWhenAsked()
+        Dodavatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel, Archivace) VALUES ('T008 Dodavatel', 1, 0); SELECT SCOPE_IDENTITY()"))
+        Importovat(366, New IxleZa.Sklad.Import_MinMax, "Skupina;Vyrobce;Min;Max" & vbCrLf & "T008A;TB008;4;6" & vbCrLf,
+                   {"cbo_CisloSkupiny:Skupina", "cbo_Vyrobce:Vyrobce", "cbo_Minimum:Min", "cbo_Maximum:Max"}, "optNaDodavatele")
+        ' With "stock cards" checked (as the form opens), the supplier's variant of the group and
+        ' its card in the warehouse are made, and the card gets the file's minimum and maximum.
+        Assert.Equal(4.0, CDbl(Value("SELECT SKLAD_Karty.Minimum_MJ FROM SKLAD_Karty JOIN SKLAD_Produkty ON SKLAD_Produkty.ID=SKLAD_Karty.ID_Produkt WHERE SKLAD_Produkty.ID_Parent=@ID AND SKLAD_Produkty.ID_Dodavatel=" & Dodavatel & " AND SKLAD_Karty.ID_Sklad=" & IDSklad, Skupina)))
     End Sub
 
     <Fact>
