@@ -921,6 +921,8 @@ Public Class IFormMainBar
         C_SelectedMonth = LastMonth
         ' Vsechny doklady od pocatku (editor faktury 052): editory data se nenastavuji.
         Historical = 0
+        ' 008's import designers: no preset range.
+        Normal = 0
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

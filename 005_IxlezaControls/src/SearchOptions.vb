@@ -73,4 +73,6 @@ Public Enum SearchOptions
     OnlyThisStatement = StartWith
     BeginsWith = StartWith
     AnyWord = Contains
+    ' 008's import designers: search by name, as the bar's default.
+    Name = StartWith
 End Enum
