@@ -147,6 +147,7 @@ Public Class Karta
         Public HoldMinReason As String
         Public HoldMinIDUser As Integer
         Public HoldMinDateValid As Date
+
         Public Sub New(ByVal HoldMin As Boolean, ByVal HoldMinDate As Date, ByVal HoldMinReason As String, ByVal HoldMinIDUser As Integer, ByVal HoldMinDateValid As Date)
             Me.HoldMin = HoldMin
             Me.HoldMinDate = HoldMinDate
@@ -154,11 +155,13 @@ Public Class Karta
             Me.HoldMinIDUser = HoldMinIDUser
             Me.HoldMinDateValid = HoldMinDateValid
         End Sub
+
         Friend Shared Function Nacti(ByVal rd As SqlDataReader) As MinMaxLock
             If Not rd.Read Then Return New MinMaxLock(False, Date.MinValue, "", -1, Date.MinValue)
             Return New MinMaxLock(Val(rd("HoldMin") & "") <> 0, If(IsDBNull(rd("HoldMinDate")), Date.MinValue, CDate(rd("HoldMinDate"))), rd("HoldMinReason") & "",
                                   CInt(Val(rd("HoldMinIDUser") & "")), If(IsDBNull(rd("HoldMinDateValid")), Date.MinValue, CDate(rd("HoldMinDateValid"))))
         End Function
+
         Friend Sub Parametry(ByVal cm As SqlCommand)
             cm.Parameters.AddWithValue("@HoldMin", If(HoldMin, 1, 0))
             cm.Parameters.AddWithValue("@HoldMinDate", HoldMinDate)
@@ -167,18 +170,32 @@ Public Class Karta
             cm.Parameters.AddWithValue("@HoldMinDateValid", If(HoldMinDateValid = Date.MinValue, CObj(DBNull.Value), HoldMinDateValid))
         End Sub
     End Class
+
     ''' <summary>Zamek minima a maxima karty (SKLAD_Karty.HoldMin...).</summary>
     Public Shared Property LockMinMax(ByVal ID As Integer) As MinMaxLock
+        Get
             Dim cm As New SqlCommand("SELECT HoldMin, HoldMinDate, HoldMinReason, HoldMinIDUser, HoldMinDateValid FROM SKLAD_Karty WHERE ID=@ID", Database.Connection)
+            Dim rd As SqlDataReader = Nothing
+            Try
                 cm.Parameters.AddWithValue("@ID", ID)
+                rd = cm.ExecuteReader
                 Return MinMaxLock.Nacti(rd)
+            Finally
+                Database.Close(rd, cm)
+            End Try
+        End Get
         Set(ByVal Value As MinMaxLock)
             Dim cm As New SqlCommand("UPDATE SKLAD_Karty SET HoldMin=@HoldMin, HoldMinDate=@HoldMinDate, HoldMinReason=@HoldMinReason, HoldMinIDUser=@HoldMinIDUser, HoldMinDateValid=@HoldMinDateValid WHERE ID=@ID", Database.Connection)
+            Try
                 cm.Parameters.AddWithValue("@ID", ID)
                 Value.Parametry(cm)
                 cm.ExecuteNonQuery()
+            Finally
                 Database.Close(cm)
+            End Try
         End Set
+    End Property
+
     ''' <summary>
     ''' Nastavi minimum a maximum karty (Minimum_MJ, Maximum_MJ) a zapise zmenu do historie karty
     ''' (SKLAD_Karty_ChangeHistory) se zpusobem Zdroj a prihlasenym uzivatelem.
@@ -196,15 +213,7 @@ Public Class Karta
         Finally
             Database.Close(cm)
         End Try
-    ''' <summary>Zjednodusene umisteni karty (jedna pozice jako text, SKLAD_Karty.Pozice_Zjednodusena).</summary>
-    Public Shared Property UmisteniZjednodusene(ByVal ID As Integer) As String
-            Return Hodnota("SELECT Pozice_Zjednodusena FROM SKLAD_Karty WHERE ID=@ID", ID) & ""
-        Set(ByVal Value As String)
-            Dim cm As New SqlCommand("UPDATE SKLAD_Karty SET Pozice_Zjednodusena=@Pozice WHERE ID=@ID", Database.Connection)
-                cm.Parameters.AddWithValue("@Pozice", Value & "")
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-                Database.Close(cm)
-        End Set
+    End Sub
+
 End Class
 End Namespace

@@ -131,31 +131,5 @@ Public Class Skupina
         End Try
     End Sub
 
-    ''' <summary>Zjednodusene umisteni skupiny ve skladu (SKLAD_Karty_Skupiny_PoziceZ.Pozice).</summary>
-    Public Shared Property UmisteniZjednodusene(ByVal IDSkupina As Integer, ByVal IDSklad As Integer) As String
-        Get
-            Dim cm As New SqlCommand("SELECT Pozice FROM SKLAD_Karty_Skupiny_PoziceZ WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Skupina", IDSkupina)
-                cm.Parameters.AddWithValue("@Sklad", IDSklad)
-                Return cm.ExecuteScalar & ""
-            Finally
-                Database.Close(cm)
-            End Try
-        End Get
-        Set(ByVal Value As String)
-            Dim cm As New SqlCommand("IF EXISTS (SELECT ID FROM SKLAD_Karty_Skupiny_PoziceZ WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad) " &
-                                     "UPDATE SKLAD_Karty_Skupiny_PoziceZ SET Pozice=@Pozice WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad " &
-                                     "ELSE INSERT INTO SKLAD_Karty_Skupiny_PoziceZ (ID_Skupina, ID_Sklad, Pozice) VALUES (@Skupina, @Sklad, @Pozice)", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Skupina", IDSkupina)
-                cm.Parameters.AddWithValue("@Sklad", IDSklad)
-                cm.Parameters.AddWithValue("@Pozice", Value & "")
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
-        End Set
-    End Property
 End Class
 End Namespace
