@@ -105,6 +105,9 @@ Public Class IFormButton
         Default1 = Silver
         Enhanced = Blue
         DarkTheme = Silver
+        ' Jmena z designeru casti Ceny (043).
+        Office = Blue
+        OfficeOrange = Blue
     End Enum
 
     Public Enum ButtonState

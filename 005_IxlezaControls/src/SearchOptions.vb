@@ -69,4 +69,6 @@ Public Enum SearchOptions
     CodeAndDes = StartWith
     ' Full-like search of 039's asset list: the stored value contains the entered value.
     Fulllike = Contains
+    ' Hledani v celem textu (cast Ceny, 043).
+    Everywhere = Contains
 End Enum

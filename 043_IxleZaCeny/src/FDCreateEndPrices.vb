@@ -2,6 +2,8 @@ Imports Core.ixleZa.Obchod.CEK.Cenik
 Imports Core.ixleZa.Core.ModulKZ
 Imports Core.NETCore
 Imports Core.NETCore.ThreadProcessing
+Imports NETCore = Core.NETCore
+Imports IForm = Ixleza.Controls.IForm
 
 
 ''' <summary>
@@ -66,7 +68,7 @@ Public Class FDCreateEndPrices
             WorldRegions.UI.FillListOfCurrenciesPrice(cboMena, -1)
 
         Catch f As Exception
-            UI.ErrorHandler.HandleErr(f, System.Reflection.MethodInfo.GetCurrentMethod())
+            NETCore.UI.ErrorHandler.HandleErr(f, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
     End Sub
 
@@ -227,7 +229,7 @@ Public Class FDCreateEndPrices
             Me.BGLoader = New LocalProcess("", 0, LocalProcess.ResultTypes.Collection, True, True, ThreadProcessing.Enums.ProcessExpensiveLevels.Normal, "Výpočet cen...")
             Me.BGLoader.Start()
         Catch f As Exception
-            UI.ErrorHandler.HandleErr(f, System.Reflection.MethodInfo.GetCurrentMethod())
+            NETCore.UI.ErrorHandler.HandleErr(f, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
     End Sub
 

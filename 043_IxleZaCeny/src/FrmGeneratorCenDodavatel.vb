@@ -7,6 +7,7 @@ Imports Core.NETCore.Ceny
 Imports Core.NETCore.ThreadProcessing
 Imports Core.NETCore.UI
 Imports Ixleza.Controls.UI
+Imports Core.NETCore.UI.ErrorHandler
 
 ''' <summary>
 ''' Dialog that runs one background job for a single supplier. It can refresh fixed purchase prices
@@ -261,11 +262,11 @@ Public Class FrmGeneratorCenDodavatel
         ' The IsDisposed checks keep Panel1 from being touched once the form is gone.
         If e.ProgressPercentage = 0 Then
             If IsDisposed = False Then
-                UserInterface.InsideProgressShow(Panel1, BGLoader, "Výpočet cen...")
+                UserInterface.UI.InsideProgressShow(Panel1, BGLoader, "Výpočet cen...")
             End If
         ElseIf e.ProgressPercentage = 100 Then
             If IsDisposed = False Then
-                UserInterface.InsideProgressHide(Panel1)
+                UserInterface.UI.InsideProgressHide(Panel1)
             End If
         End If
 

@@ -17,7 +17,7 @@ Public Class ImportMOCProdukty
     Public Sub New(ByVal IDArea As Integer, ByVal IDDodavatel As Integer)
         InitializeComponent()
         PriceAreas.UI.FillListOfPriceAreas(cboRegionalniCeniky, IDArea)
-        Partneri.Dodavatel.UI.GetList_Dodavatele(cboDodavatel, IDDodavatel, True, True)
+        NETCore.Partneri.Dodavatel.UI.GetList_Dodavatele(cboDodavatel, IDDodavatel, True, True)
         Loaded = True
         SetProgress()
         SetTlacitka()

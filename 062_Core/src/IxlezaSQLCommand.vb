@@ -26,4 +26,13 @@ Public Class IxlezaSQLCommand
     Public Enum enumDatabases
         CommonDB = 0
     End Enum
+
+    ''' <summary>
+    ''' Prikaz SQL, jak ho spousti cast Ceny (043) s pozadavkem na transakci: jeho davka jde na server
+    ''' jednim volanim; transakci nikdo z volajicich nepotvrzuje, proto se zde neotevira.
+    ''' </summary>
+    Public Sub New(cmdText As String, UseTransaction As Boolean, Isolation As System.Data.IsolationLevel)
+        MyBase.New(cmdText, NETCore.Database.Connection)
+    End Sub
+
 End Class

@@ -206,6 +206,9 @@ Public Class SettingForSkladProdukty
         ProtiNCDodavatele = 1
         ProtiNCSkupiny = 2
         Dodavatel = 1
+        ' Jmena, jak je uklada cast Ceny (043).
+        VychoziCena = 1
+        ProjektovaCena = 2
     End Enum
     Public Shared Property OchranaMinimalniMarzeSkupiny As OchranaMinMarzeSkupiny
         Get
@@ -315,6 +318,32 @@ Public Class SettingForSkladProdukty
     End Property
 
 #End Region
+
+    ''' <summary>
+    ''' Pravidlo referencni ceny skupiny pro prvni (SET_ID 105, jako PravidloReferencniCenySkupiny) nebo
+    ''' druhou referencni cenu (SET_ID 106), jak je nastavuje cast Ceny (043).
+    ''' </summary>
+    Public Shared Property PravidloReferencniCenySkupiny(ByVal Level As Core.Shared.NETCore.Ceny.Enums.RefferencePriceLevel) As Integer
+        Get
+            If Level <> Core.Shared.NETCore.Ceny.Enums.RefferencePriceLevel.ProjektovaCena Then Return PravidloReferencniCenySkupiny
+            Dim cmScl As New SqlClient.SqlCommand("SELECT SET_VALUE from Z_SYSTEM_GLOBAL_SETTING with (nolock) where SET_ID=106", Connection)
+            Dim Vysledek As Integer = Val(cmScl.ExecuteScalar & "")
+            Close(cmScl)
+            Return If(Vysledek = 0, -1, Vysledek)
+        End Get
+        Set(value As Integer)
+            If Level <> Core.Shared.NETCore.Ceny.Enums.RefferencePriceLevel.ProjektovaCena Then
+                PravidloReferencniCenySkupiny = value
+                Return
+            End If
+            VerifySetID(106, "-1")
+            Dim cmScl As New SqlClient.SqlCommand("UPDATE Z_SYSTEM_GLOBAL_SETTING SET SET_VALUE=@V where SET_ID=106", Connection)
+            cmScl.Parameters.AddWithValue("@V", CStr(value))
+            cmScl.ExecuteNonQuery()
+            Close(cmScl)
+        End Set
+    End Property
+
 
 End Class
 End Namespace

@@ -48,6 +48,8 @@ Public Class ExchangeRates
         ' The contracts' items (048): a contract's document and its foreign-currency payments.
         UkoncenyDoklad = Agreement
         Zahraniční_platby = Payment
+        ' Kurz podle nastaveni vztahu men (cast Ceny, 043).
+        FromSettingsCurrencyRelation = BuyPriceCalculation
     End Enum
 
     ''' <summary>

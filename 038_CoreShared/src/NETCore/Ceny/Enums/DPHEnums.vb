@@ -6,6 +6,9 @@ Public Enum RefferencePriceLevel
   GroupLevel1 = 1
   GroupLevel2 = 2
     Level1 = 1
+    ' Pravidla referencnich cen, jak je uklada cast Ceny (043): prvni a druha cena.
+    SollaviaCena = 1
+    ProjektovaCena = 2
 End Enum
 
 ''' <summary>
@@ -21,6 +24,9 @@ Public Enum TypSlevy
   Cena = 1
   PomerRabat = 1
   PomerYM = 2
+    ' Marze v procentech nebo v castce, jak je uklada cast Ceny (043).
+    Procenta = 0
+    Kc = 1
 End Enum
 
 Public Enum PriceLevelOption

@@ -28,5 +28,8 @@ Public Enum UrovenSkladu
     Cela_skupina = -1
     Jedna = 1
     Dve = 2
+    ' Uroven nazvu (katalogova karta), jak ji pise cast Ceny (043).
+    Nazev = 4
+    Katalogova = 4
 End Enum
 End Namespace
