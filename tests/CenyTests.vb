@@ -258,4 +258,145 @@ Public Class CenyTests
             Value("DELETE SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", Podskupina)
         End Try
     End Sub
+
+    ' The price manager's toolbar (CtlStructure.5), as its tool click raises it.
+    Private Shared Sub Tool(Struktura As IxleZa.Ceny.ctlStructure, Key As String)
+        Dim Bar = CType(GetType(IxleZa.Ceny.ctlStructure).GetProperty("tbMainTools", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Struktura), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+        GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
+        Application.DoEvents()
+    End Sub
+
+    ' The price manager with the test supplier picked and its whole structure (node 0) selected.
+    Private Shared Function Spravce(F As Form, IDDodavatel As Integer) As IxleZa.Ceny.ctlStructure
+        Dim Struktura = Find(Of IxleZa.Ceny.ctlStructure)(F, "CtlStructure1")
+        Vybrat(Struktura, IDDodavatel)
+        Dim Slevy = Find(Of UltraTree)(Find(Of IxleZa.Ceny.ctlSlevy)(Struktura, "CtlSlevy1"), "treeStructure")
+        Dim Tree = Struktura.Controls.Find("treeStructure", True).OfType(Of UltraTree).First(Function(c) c IsNot Slevy)
+        Tree.SelectedNode = Tree.Nodes(0)
+        Application.DoEvents()
+        Return Struktura
+    End Function
+
+    Private Shared Function Strom(Struktura As IxleZa.Ceny.ctlStructure) As UltraTree
+        Dim Slevy = Find(Of UltraTree)(Find(Of IxleZa.Ceny.ctlSlevy)(Struktura, "CtlSlevy1"), "treeStructure")
+        Return Struktura.Controls.Find("treeStructure", True).OfType(Of UltraTree).First(Function(c) c IsNot Slevy)
+    End Function
+
+    Private Function Marze() As Object
+        Return Value("SELECT Marze_Procenta FROM SYSTEM_Kontakty_Ceny_Marze WHERE ID_Kontakt=@ID AND ID_Skupina=-1 AND ID_Skupina_Typ=-1 AND ID_Area IS NULL OR ID_Kontakt=@ID AND ID_Skupina=-1 AND ID_Skupina_Typ=-1 AND ID_Area=-1", Dodavatel)
+    End Function
+
+    <Fact>
+    Public Sub PriceMgm_MarginOfTheSuppliersStructureIsSaved()
+        Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
+            Dim Struktura = Spravce(F, Dodavatel)
+            Edit(Strom(Struktura).Nodes(0).Cells("Marze"), "35")
+            Assert.Equal(35.0, CDbl(Marze()))
+            ' A new margin is saved into the base price list, once.
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty_Ceny_Marze WHERE ID_Kontakt=@ID", Dodavatel)))
+            Edit(Strom(Struktura).Nodes(0).Cells("Marze"), "28")
+            Assert.Equal(28.0, CDbl(Marze()))
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty_Ceny_Marze WHERE ID_Kontakt=@ID", Dodavatel)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PriceMgm_PriceGeneratorProposesCounterPricesOfTheSuppliersProducts()
+        Dim Druhy = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, Cena_Nakupni, ID_Dodavatel) VALUES (2, @ID, N'CT-101', 40, " & Dodavatel & "); SELECT SCOPE_IDENTITY()", Skupina))
+        Try
+            Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (@ID, -1, -1, 60)", Dodavatel)
+            Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
+                Dim Struktura = Spravce(F, Dodavatel)
+                Dim Generator As Form = Nothing
+                Dialogs(Sub() Tool(Struktura, "Prepocet"),
+                        Sub(Dlg)
+                            Generator = Dlg
+                            Find(Of CheckBox)(Dlg, "chkAktualizovatCenik").Checked = False
+                            Find(Of CheckBox)(Dlg, "chkNavrhnoutMOC").Checked = True
+                            Find(Of CheckBox)(Dlg, "chkJenVybranyRegionalniCenik").Checked = True
+                            Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                        End Sub,
+                        Sub(Dlg)
+                            ' "Výpočet je dokončen."
+                            Dlg.DialogResult = DialogResult.OK
+                            Generator.BeginInvoke(New MethodInvoker(Sub() Generator.Close()))
+                        End Sub)
+            End Using
+            Assert.Equal(160.0, CDbl(Value("SELECT Cena_Prodejni FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND ID_Produkt=@ID", Produkt)))
+            Assert.Equal(64.0, CDbl(Value("SELECT Cena_Prodejni FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND ID_Produkt=@ID", Druhy)))
+        Finally
+            Value("DELETE SKLAD_Produkty_Ceny WHERE ID_Produkt=@ID; DELETE SKLAD_Produkty WHERE ID=@ID", Druhy)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PriceMgm_CounterPricesImportedFromAFileByGroupNumber()
+        ' The import lists the suppliers (JeDodavatel) with this one picked.
+        Value("UPDATE SYSTEM_Kontakty SET JeDodavatel=1 WHERE ID=@ID", Dodavatel)
+        Dim Skupina2 = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'CT-200'); SELECT SCOPE_IDENTITY()"))
+        Dim Druhy = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, ID_Dodavatel) VALUES (2, @ID, N'CT-200', " & Dodavatel & "); SELECT SCOPE_IDENTITY()", Skupina2))
+        Dim Soubor = System.IO.Path.Combine(System.IO.Path.GetTempPath, "ceny043-" & Diagnostics.Process.GetCurrentProcess.Id & ".csv")
+        ' A text file (the dialog offers Excel, which needs OLE DB). The second line's price is no number:
+        ' no price is written for its group.
+        System.IO.File.WriteAllText(Soubor, "Skupina;Znacka;MOC" & vbCrLf & "CT-100;CTBRAND;199" & vbCrLf & "CT-200;CTBRAND;neni" & vbCrLf, Text.Encoding.UTF8)
+        Try
+            Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
+                Dim Struktura = Spravce(F, Dodavatel)
+                Dialogs(Sub() Tool(Struktura, "ImportPultCeny"),
+                        Sub(Dlg)
+                            Find(Of Core.ctlDataSource)(Dlg, "CtlDataSource1").SelectDataFile(Soubor, "", Core.ctlDataSource.ImportType.CSV)
+                            For Each m In {"cboObjednaciKod:Skupina", "cboVyrobce:Znacka", "cboMoc:MOC"}
+                                Dim Combo = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, m.Split(":"c)(0))
+                                Combo.SelectedIndex = Combo.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) i.DisplayText = m.Split(":"c)(1))
+                            Next
+                            Find(Of CheckBox)(Dlg, "chkExportDiff").Checked = False
+                            Find(Of Button)(Dlg, "BtnStart").PerformClick()
+                            Dlg.Close()
+                        End Sub)
+            End Using
+            Assert.Equal(199.0, CDbl(Value("SELECT Cena_Prodejni FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND ID_Produkt=@ID", Produkt)))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=@ID", Druhy)))
+        Finally
+            System.IO.File.Delete(Soubor)
+            Value("DELETE SKLAD_Produkty_Ceny WHERE ID_Produkt IN (SELECT ID FROM SKLAD_Produkty WHERE ID_Dodavatel=@ID); DELETE SKLAD_Produkty WHERE ID_Dodavatel=@ID AND ID<>" & Produkt, Dodavatel)
+            Value("DELETE SKLAD_Produkty WHERE ID=@ID", Skupina2)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PriceMgm_MarginsClearedAfterABackupComeBackFromIt()
+        Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (@ID, -1, -1, 22)", Dodavatel)
+        Dim Pred = CInt(Value("SELECT isnull(max(ID),0) FROM SYSTEM_Kontakty_Backup"))
+        Try
+            Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
+                Dim Struktura = Spravce(F, Dodavatel)
+                ' Clear asks to confirm, then whether to back up first: Yes.
+                Dialogs(Sub() Tool(Struktura, "Clear"), Sub(Dlg) Dlg.DialogResult = DialogResult.OK, Sub(Dlg) Dlg.DialogResult = DialogResult.Yes)
+                Assert.Null(Marze())
+                Dim Zaloha = CInt(Value("SELECT ID FROM SYSTEM_Kontakty_Backup WHERE ID>@ID AND Description=N'(Automated backup)'", Pred))
+                ' The backups' list restores it (after its question).
+                Tool(Struktura, "RestoreBackup")
+                Using Seznam = Application.OpenForms.OfType(Of IxleZa.Ceny.frmBackupList).Single
+                    Dim Grd = Find(Of UltraGrid)(Seznam, "IxleZaGrid1")
+                    ' The list loads in the background.
+                    Dim Do_ = Now.AddSeconds(10)
+                    Do While Now < Do_ AndAlso Not Grd.Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = Zaloha)
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(50)
+                    Loop
+                    For Each r In Grd.Rows.Cast(Of UltraGridRow)
+                        r.Selected = CInt(r.Cells("ID").Value) = Zaloha
+                    Next
+                    Application.DoEvents()
+                    ' The button answers a mouse click.
+                    Dialogs(Sub() GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(Seznam, "btnRestore"), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)}), Sub(Dlg) Dlg.DialogResult = DialogResult.Yes)
+                End Using
+                Assert.Equal(22.0, CDbl(Marze()))
+                Assert.Equal(1, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty_Backup WHERE ID=@ID AND DateRestored IS NOT NULL AND IDUserRestored=1", Zaloha)))
+            End Using
+        Finally
+            Value("DELETE SYSTEM_Kontakty_BACKUP_Ceny_Marze WHERE IDBackup>@ID; DELETE SYSTEM_Kontakty_BACKUP_Ceny WHERE IDBackup>@ID; DELETE SYSTEM_Kontakty_Backup WHERE ID>@ID", Pred)
+        End Try
+    End Sub
+
 End Class

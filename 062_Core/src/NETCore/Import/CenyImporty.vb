@@ -8,12 +8,13 @@ Namespace NETCore.Import
 Public Class MOCProdukty
     ''' <summary>Zapise pultove ceny (hladina 0) nalezenych produktu v oblasti IDArea; zamcene skupiny jen s Prepsat.</summary>
     Public Shared Function CreateByImportDifferentialDatabase(ByVal IDSession As Integer, ByVal Prepsat As Boolean, ByVal IDArea As Integer, ByVal IDDodavatel As Integer) As ImportResult
-        Return ImportResult.Run("UPDATE SKLAD_Produkty_Ceny SET Cena_Prodejni=d.Cena, Zmena_Datum=getdate() FROM IMPORT_DiffDatabase d JOIN SKLAD_Produkty p ON p.ID=d.IDProdukt " &
-                                "LEFT JOIN SKLAD_Produkty s ON s.ID=p.ID_Parent WHERE d.IDSession=@S AND SKLAD_Produkty_Ceny.ID_Produkt=d.IDProdukt AND SKLAD_Produkty_Ceny.ID_Hladina=0 " &
-                                "AND isnull(SKLAD_Produkty_Ceny.ID_Area,-1)=" & IDArea & " AND d.Cena>0 AND (" & If(Prepsat, 1, 0) & "=1 OR isnull(s.ZamekMOC,0)=0); " &
-                                "INSERT INTO SKLAD_Produkty_Ceny (ID_Produkt, ID_Hladina, ID_Area, Cena_Prodejni, Zmena_Datum) SELECT d.IDProdukt, 0, " & IDArea & ", d.Cena, getdate() " &
-                                "FROM IMPORT_DiffDatabase d JOIN SKLAD_Produkty p ON p.ID=d.IDProdukt LEFT JOIN SKLAD_Produkty s ON s.ID=p.ID_Parent WHERE d.IDSession=@S AND d.Cena>0 " &
-                                "AND (" & If(Prepsat, 1, 0) & "=1 OR isnull(s.ZamekMOC,0)=0) AND NOT EXISTS (SELECT 1 FROM SKLAD_Produkty_Ceny c WHERE c.ID_Produkt=d.IDProdukt AND c.ID_Hladina=0 AND isnull(c.ID_Area,-1)=" & IDArea & ")",
+        Dim Radky As String = "SELECT d.IDProdukt FROM IMPORT_DiffDatabase d JOIN SKLAD_Produkty p ON p.ID=d.IDProdukt LEFT JOIN SKLAD_Produkty s ON s.ID=p.ID_Parent " &
+                              "WHERE d.IDSession=@S AND d.Cena>0 AND (" & If(Prepsat, 1, 0) & "=1 OR isnull(s.ZamekMOC,0)=0)"
+        Return ImportResult.Run("UPDATE SKLAD_Produkty_Ceny SET Cena_Prodejni=(SELECT MAX(d.Cena) FROM IMPORT_DiffDatabase d WHERE d.IDSession=@S AND d.IDProdukt=SKLAD_Produkty_Ceny.ID_Produkt), " &
+                                "Zmena_Datum=getdate() WHERE ID_Hladina=0 AND isnull(ID_Area,-1)=" & IDArea & " AND ID_Produkt IN (" & Radky & "); " &
+                                "INSERT INTO SKLAD_Produkty_Ceny (ID_Produkt, ID_Hladina, ID_Area, Cena_Prodejni, Zmena_Datum) SELECT d.IDProdukt, 0, " & IDArea & ", MAX(d.Cena), getdate() " &
+                                "FROM IMPORT_DiffDatabase d WHERE d.IDSession=@S AND d.IDProdukt IN (" & Radky & ") " &
+                                "AND NOT EXISTS (SELECT 1 FROM SKLAD_Produkty_Ceny c WHERE c.ID_Produkt=d.IDProdukt AND c.ID_Hladina=0 AND isnull(c.ID_Area,-1)=" & IDArea & ") GROUP BY d.IDProdukt",
                                 IDSession, IDDodavatel)
     End Function
 End Class
@@ -64,8 +65,9 @@ End Class
 Public Class NCSkupiny
     ''' <summary>Zapise nakupni cenu (Cena_Nakupni) produktum nalezenych skupin (bez Prepsat jen nezamcenych).</summary>
     Public Shared Function CreateByImportDifferentialDatabase(ByVal IDSession As Integer, ByVal Prepsat As Boolean) As ImportResult
-        Return ImportResult.Run("UPDATE SKLAD_Produkty SET Cena_Nakupni=d.Cena FROM IMPORT_DiffDatabase d JOIN SKLAD_Produkty s ON s.ID=d.IDProdukt " &
-                                "WHERE d.IDSession=@S AND d.Cena>0 AND SKLAD_Produkty.ID_Parent=s.ID AND (" & If(Prepsat, 1, 0) & "=1 OR isnull(s.ZamekMOC,0)=0)", IDSession, -1)
+        Return ImportResult.Run("UPDATE SKLAD_Produkty SET Cena_Nakupni=(SELECT MAX(d.Cena) FROM IMPORT_DiffDatabase d WHERE d.IDSession=@S AND d.IDProdukt=SKLAD_Produkty.ID_Parent) " &
+                                "WHERE ID_Parent IN (SELECT s.ID FROM IMPORT_DiffDatabase d JOIN SKLAD_Produkty s ON s.ID=d.IDProdukt WHERE d.IDSession=@S AND d.Cena>0 AND (" &
+                                If(Prepsat, 1, 0) & "=1 OR isnull(s.ZamekMOC,0)=0))", IDSession, -1)
     End Function
 End Class
 
@@ -87,10 +89,13 @@ Partial Public Class Produkty
 End Class
 
 Partial Public Class DifferencialDatabase
-    ''' <summary>Dohleda produkty radku relace podle kodu mezi produkty dodavatele, jinak podle kodu.</summary>
+    ''' <summary>
+    ''' Dohleda produkty radku relace podle cisla skupiny (Skupina, kod skupiny zbozi): produkt dodavatele
+    ''' v teto skupine, jinak -1.
+    ''' </summary>
     Public Shared Sub CreateDifferentialDatabase(ByVal IDSession As Integer, ByVal IDDodavatel As Integer)
-        ImportResult.Run("UPDATE IMPORT_DiffDatabase SET IDProdukt=isnull((SELECT MIN(P.ID) FROM SKLAD_Produkty P WHERE P.Kod_Zbozi=IMPORT_DiffDatabase.Kod AND P.ID_Dodavatel=@D)," &
-                         "isnull((SELECT MIN(P.ID) FROM SKLAD_Produkty P WHERE P.Kod_Zbozi=IMPORT_DiffDatabase.Kod),-1)) WHERE IDSession=@S", IDSession, IDDodavatel)
+        ImportResult.Run("UPDATE IMPORT_DiffDatabase SET IDProdukt=isnull((SELECT MIN(P.ID) FROM SKLAD_Produkty S JOIN SKLAD_Produkty P ON P.ID_Parent=S.ID " &
+                         "WHERE S.ID_Level=1 AND S.Kod_Zbozi=IMPORT_DiffDatabase.Skupina AND P.ID_Dodavatel=@D),-1) WHERE IDSession=@S", IDSession, IDDodavatel)
     End Sub
 End Class
 End Namespace
