@@ -75,4 +75,6 @@ Public Enum SearchOptions
     AnyWord = Contains
     ' 008's import designers: search by name, as the bar's default.
     Name = StartWith
+    ' Hledani v celem textu (cast Ceny, 043).
+    Everywhere = Contains
 End Enum

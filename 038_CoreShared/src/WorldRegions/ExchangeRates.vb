@@ -71,6 +71,8 @@ Public Class ExchangeRates
         SelectedPartner = BuyPriceCalculation
         MenaIS = BuyPriceCalculation
         Buy = BuyPriceCalculation
+        ' Kurz podle nastaveni vztahu men (cast Ceny, 043).
+        FromSettingsCurrencyRelation = BuyPriceCalculation
     End Enum
 
     ''' <summary>

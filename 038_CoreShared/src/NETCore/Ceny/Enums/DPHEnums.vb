@@ -8,6 +8,9 @@ Public Enum RefferencePriceLevel
     Level1 = 1
     ' Pravidlo referencni ceny skupiny (052 Add_Polozka_Zbozi), jako prvni uroven.
     Skupina = 1
+    ' Pravidla referencnich cen, jak je uklada cast Ceny (043): prvni a druha cena.
+    SollaviaCena = 1
+    ProjektovaCena = 2
 End Enum
 
 ''' <summary>
@@ -23,6 +26,9 @@ Public Enum TypSlevy
   Cena = 1
   PomerRabat = 1
   PomerYM = 2
+    ' Marze v procentech nebo v castce, jak je uklada cast Ceny (043).
+    Procenta = 0
+    Kc = 1
 End Enum
 
 Public Enum PriceLevelOption
