@@ -30,7 +30,7 @@ Partial Public Class frmOdeslatObjednavky
     Private Sub AsyncTester_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles AsyncTester.DoWork
         ' Each case has the same two stages: connect and probe the service, then validate. Exit
         ' Select after a failed first stage skips the second stage.
-        Select Case Dodavatel.GetDodavatelEdiType(Me.iIDSupplier)
+        Select Case Dodavatel.Dodavatel.GetDodavatelEdiType(Me.iIDSupplier)
             Case 1
 
                 Try
@@ -240,7 +240,7 @@ Partial Public Class frmOdeslatObjednavky
                     Dim onlineWSController As Core.NETCore.Partneri.Dodavatel.OnLine.OnlineWSController = Nothing
                     ' The type is read again here to pick the supplier enum. Case 6 selects
                     ' Motorgal_PRO and case 3 selects Motorgal.
-                    Select Case Dodavatel.GetDodavatelEdiType(Me.iIDSupplier)
+                    Select Case Dodavatel.Dodavatel.GetDodavatelEdiType(Me.iIDSupplier)
                         Case 6 'Pro
                             onlineWSController = New Core.NETCore.Partneri.Dodavatel.OnLine.OnlineWSController(Core.NETCore.Partneri.Dodavatel.OnLine.Suppliers.Motorgal_PRO, Core.NETCore.Partneri.Dodavatel.OnlineWSConfiguration(iIDSupplier, CboStredisko.SelectedItem.DataValue))
                         Case 3 'MOC

@@ -70,6 +70,15 @@ Namespace ClassesWS
         <DataMember()> RelationAlreadyExists_SetActive = 102
         <DataMember()> RelationAlreadyExists_AlreadyActive = 103
 
+        <DataMember()> SUCCESS = 2
+        <DataMember()> FAILED = 3
+        <DataMember()> WrongCredentials = 710
+        <DataMember()> ServiceAccessNotAllowed = 711
+        <DataMember()> ServiceNotSupported = 712
+        <DataMember()> UnspecifiedError = 713
+        <DataMember()> ServiceNotAllowed = 714
+        <DataMember()> ServiceAccessNotActive = 715
+        <DataMember()> SERVICENOTCONFIGURED = 716
     End Enum
 #End Region
 End Namespace

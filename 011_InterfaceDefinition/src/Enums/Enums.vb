@@ -118,6 +118,23 @@ Namespace Enums
         Prislib = 4
         IntradayPodrizena = 7
         Reservation = 8
+        Neznámá = -2
+        BezneObjednani = 9
+        OsobniOdber = 10
+        Stazena = 11
+        Sklad_CRATE = 12
+    End Enum
+
+    ''' <summary>
+    ''' EDI dodavatelu, ktere se prihlasuji po strediscich (023 frmOdeslatObjednavky). Hodnoty lezi mimo
+    ''' typy sluzeb 1 az 7 (EDIOnline.EdiWSTypes), se kterymi se porovnavaji.
+    ''' </summary>
+    Public Enum DodavatelEdiType
+        MetelkaEDI = 20
+        AutobonWs1 = 21
+        AutoSourceWS = 22
+        FTWebsystem = 23
+        TecDocWsV2 = 24
     End Enum
 
     Public Enum PuvodObjednavky

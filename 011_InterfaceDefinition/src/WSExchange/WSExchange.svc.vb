@@ -175,6 +175,13 @@ Partial Public Class WSExchangeOrders
                 [NotSupplier] = 8
                 [NotFound] = 9
                 [IncorrectMinOrderSize] = 10
+                Predpokladano = 2
+                FinalOK = 3
+                PolozkaNenalezena = 11
+                ProblemSdodavatelem = 12
+                SoftReject = 13
+                SupplierHardReject = 14
+                RejectedBySupplier = 15
             End Enum
 
             ''' <summary>
@@ -239,6 +246,8 @@ Partial Public Class WSExchangeOrders
                 [OK] = 1
                 [NotSupplier] = 8
                 [NotFound] = 9
+                ItemNotOnStock = 11
+                SupplierConectionError = 12
             End Enum
 
             Private iItemState As ItemStates = ItemStates._NA
@@ -285,6 +294,11 @@ Partial Public Class WSExchangeOrders
 
                 _Err = 9
                 _NotAllowed = -2
+                OK = 2
+                FinalOK = 3
+                ErrorOnImport = 10
+                RequestProcessingError = 11
+                RejectedBySupplier = 12
             End Enum
             Public Property SupplierOrderStatus As OrderRequestResponseStatus = OrderRequestResponseStatus._NA
             Public Property SupplierOrderNo As String = ""

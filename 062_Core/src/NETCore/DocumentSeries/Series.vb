@@ -78,5 +78,10 @@ Public Class Series
         Return GetFinalSeries(Session, Druh).Number
     End Function
 
+    ''' <summary>
+    ''' Zapnuto po dobu automatickeho importu EDI (023 PCL.EDIAutomatedImport): doklady se tvori bez obsluhy.
+    ''' </summary>
+    Public Shared Property SystemInAutomationMode As Boolean = False
+
 End Class
 End Namespace

@@ -23,6 +23,9 @@ Partial Public Class EDIOnline
         gallenex = 5
         geparts = 6
         Online = 7
+        ''' <summary>Jmena, pod kterymi typy sluzeb ctou casti 023 (motoprofil_ws, polcar_ws).</summary>
+        Motoprofil = 3
+        Polcar = 4
     End Enum
 
     Private Shared iInterface As IEDI = Nothing
