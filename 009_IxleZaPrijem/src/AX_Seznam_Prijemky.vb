@@ -158,24 +158,24 @@ Public Class AX_Seznam_Prijemky
         e.Layout.Bands(0).Columns(4).Hidden = True
         e.Layout.Bands(0).Columns(5).Hidden = True
 
-        e.Layout.Bands(0).Columns("Cislo").Header.Caption = Core.Translation.Translator.LocalizedString(1381)
-        e.Layout.Bands(0).Columns("Datum").Header.Caption = Core.Translation.Translator.LocalizedString(1382)
-        e.Layout.Bands(0).Columns("DruhPrijmu").Header.Caption = Core.Translation.Translator.LocalizedString(1383)
-        e.Layout.Bands(0).Columns("Uzivatel").Header.Caption = Core.Translation.Translator.LocalizedString(1384)
-        e.Layout.Bands(0).Columns("Dodavatel").Header.Caption = Core.Translation.Translator.LocalizedString(1385)
-        e.Layout.Bands(0).Columns("Sklad").Header.Caption = Core.Translation.Translator.LocalizedString(1386)
-        e.Layout.Bands(0).Columns("Stredisko").Header.Caption = Core.Translation.Translator.LocalizedString(1387)
-        e.Layout.Bands(0).Columns("Castka").Header.Caption = Core.Translation.Translator.LocalizedString(1388)
+        e.Layout.Bands(0).Columns("Cislo").Header.Caption = Core.Translator.LocalizedString(1381)
+        e.Layout.Bands(0).Columns("Datum").Header.Caption = Core.Translator.LocalizedString(1382)
+        e.Layout.Bands(0).Columns("DruhPrijmu").Header.Caption = Core.Translator.LocalizedString(1383)
+        e.Layout.Bands(0).Columns("Uzivatel").Header.Caption = Core.Translator.LocalizedString(1384)
+        e.Layout.Bands(0).Columns("Dodavatel").Header.Caption = Core.Translator.LocalizedString(1385)
+        e.Layout.Bands(0).Columns("Sklad").Header.Caption = Core.Translator.LocalizedString(1386)
+        e.Layout.Bands(0).Columns("Stredisko").Header.Caption = Core.Translator.LocalizedString(1387)
+        e.Layout.Bands(0).Columns("Castka").Header.Caption = Core.Translator.LocalizedString(1388)
         e.Layout.Bands(0).Columns("CastkaSklad").Header.Caption = "Částka skladová"
-        e.Layout.Bands(0).Columns("Mena").Header.Caption = Core.Translation.Translator.LocalizedString(1389)
+        e.Layout.Bands(0).Columns("Mena").Header.Caption = Core.Translator.LocalizedString(1389)
 
-        e.Layout.Bands(0).Columns("DruhDokladu").Header.Caption = Core.Translation.Translator.LocalizedString(1390)
-        e.Layout.Bands(0).Columns("Cislo_Dokladu").Header.Caption = Core.Translation.Translator.LocalizedString(1391)
-        e.Layout.Bands(0).Columns("Rok").Header.Caption = Core.Translation.Translator.LocalizedString(1392)
-        e.Layout.Bands(0).Columns("Mesic").Header.Caption = Core.Translation.Translator.LocalizedString(1393)
-        e.Layout.Bands(0).Columns("DruhDokladuDanovy").Header.Caption = Core.Translation.Translator.LocalizedString(1394)
-        e.Layout.Bands(0).Columns("DokladDanovy").Header.Caption = Core.Translation.Translator.LocalizedString(1395)
-        e.Layout.Bands(0).Columns("DokladDanovyInterni").Header.Caption = Core.Translation.Translator.LocalizedString(1396)
+        e.Layout.Bands(0).Columns("DruhDokladu").Header.Caption = Core.Translator.LocalizedString(1390)
+        e.Layout.Bands(0).Columns("Cislo_Dokladu").Header.Caption = Core.Translator.LocalizedString(1391)
+        e.Layout.Bands(0).Columns("Rok").Header.Caption = Core.Translator.LocalizedString(1392)
+        e.Layout.Bands(0).Columns("Mesic").Header.Caption = Core.Translator.LocalizedString(1393)
+        e.Layout.Bands(0).Columns("DruhDokladuDanovy").Header.Caption = Core.Translator.LocalizedString(1394)
+        e.Layout.Bands(0).Columns("DokladDanovy").Header.Caption = Core.Translator.LocalizedString(1395)
+        e.Layout.Bands(0).Columns("DokladDanovyInterni").Header.Caption = Core.Translator.LocalizedString(1396)
         e.Layout.Bands(0).Columns("DokladDanovyInterni").Width = 110
 
 
@@ -314,14 +314,14 @@ Public Class AX_Seznam_Prijemky
             Case "Predkontace"
                 ' Only supervisors may re-post, and only after confirming the prompt.
                 If Not Core.CurrentConnection.mdCurrent.User.IsSupervisor Then
-                    Ixleza.Controls.UI.MsgboxTranslated(Core.Translation.Translator.LocalizedString(927), MsgBoxStyle.Information, Nothing, "")
+                    Ixleza.Controls.UI.MsgboxTranslated(Core.Translator.LocalizedString(927), MsgBoxStyle.Information, Nothing, "")
                     Exit Sub
                 End If
-                If Ixleza.Controls.UI.MsgboxTranslated(Core.Translation.Translator.LocalizedString(928) & vbCrLf & Core.Translation.Translator.LocalizedString(929), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
+                If Ixleza.Controls.UI.MsgboxTranslated(Core.Translator.LocalizedString(928) & vbCrLf & Core.Translator.LocalizedString(929), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                     ' Each selected note is re-posted in turn by its hidden ID, with progress
                     ' reported as i out of the selected count.
                     For i As Integer = 0 To Grd.Selected.Rows.Count - 1
-                        Core.NETCore.UserInterface.MainForm.GetNew().RaiseProgress(Grd.Selected.Rows.Count, i, Core.Translation.Translator.LocalizedString(1397))
+                        Core.NETCore.UserInterface.MainForm.GetNew().RaiseProgress(Grd.Selected.Rows.Count, i, Core.Translator.LocalizedString(1397))
                         Core.NETCore.Accounting.Uctovani.PreuctovatPrijemku(CInt(Grd.Selected.Rows(i).Cells("ID").Value))
                     Next
                     ' Called without arguments once the loop has finished.

@@ -17,5 +17,7 @@ Public Enum EventsPrivate
     DeliveryNote_Changed = 9
     ''' <summary>Zmena databaze (052 ctlDoklady nacte seznam znovu).</summary>
     DatabaseChanged = 10
+    ''' <summary>Vyhlaseni aktualizace dat (seznam prijemek 009 nacte seznam znovu).</summary>
+    VyhlaseniAktualizace = 11
 End Enum
 End Namespace

@@ -1,0 +1,83 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+Imports IxleZa.Prijem
+
+''' <summary>
+''' Menu key PRIJEMKY (IxleZa.Prijem.frmList_Prijemky) through 009's own list on the SQL Server
+''' stand-in: goods received on two items through Core's Warehouse.Prijemka raise both stock cards
+''' and the receipt is listed with its supplier and purchase amount.
+''' </summary>
+<Collection("Start")>
+Public Class PrijemTests
+    Implements IDisposable
+
+    Private ReadOnly IDDodavatel, IDProdukt1, IDProdukt2, IDKarta1, IDKarta2 As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        ' Two products of a supplier, each with a card in warehouse 1: 5 pieces at 10 and none.
+        IDDodavatel = CInt(Value("INSERT INTO SYSTEM_KONTAKTY (NazevFirmy, JeDodavatel_Zkratka) VALUES (N'Příjem dodavatel', N'PRD') SELECT SCOPE_IDENTITY()"))
+        IDProdukt1 = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_Dodavatel) VALUES (2, N'PRIJ-1', @ID) SELECT SCOPE_IDENTITY()", IDDodavatel))
+        IDProdukt2 = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_Dodavatel) VALUES (2, N'PRIJ-2', @ID) SELECT SCOPE_IDENTITY()", IDDodavatel))
+        IDKarta1 = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, 5, 10) SELECT SCOPE_IDENTITY()", IDProdukt1))
+        IDKarta2 = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, 0, 0) SELECT SCOPE_IDENTITY()", IDProdukt2))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each F In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf F Is frmList_Prijemky Then F.Dispose()
+        Next
+        Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", IDDodavatel)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_SkladKarta IN (" & IDKarta1 & ", @ID)", IDKarta2)
+        Value("DELETE FROM SKLAD_Karty WHERE ID IN (" & IDKarta1 & ", @ID)", IDKarta2)
+        Value("DELETE FROM SKLAD_Produkty WHERE ID_Dodavatel=@ID", IDDodavatel)
+        Value("DELETE FROM SYSTEM_KONTAKTY WHERE ID=@ID", IDDodavatel)
+    End Sub
+
+#Region "Helpers"
+    ''' <summary>Opens the list as MainForm's RunModuleInternal does for PRIJEMKY.</summary>
+    Private Shared Function Open() As frmList_Prijemky
+        If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(103) Then Return Nothing
+        Dim F As New frmList_Prijemky
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    Private Function Stav(IDKarta As Integer) As Double
+        Return CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", IDKarta))
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub PRIJEMKY_TwoItemsRaiseTheStockAndTheReceiptIsListed()
+        Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Dim ID = Core.NETCore.Warehouse.Prijemka.Create(Session, IDDodavatel, -1, Core.NETCore.Warehouse.Enums.DruhPrijmu.BeznyPrijem, New Date(2026, 12, 1))
+        Assert.True(ID > 0)
+        Assert.True(Core.NETCore.Warehouse.Prijemka.CreateItem(ID, IDProdukt1, IDKarta1, 1, 3, "", 20, 20, 0) > 0)
+        Assert.True(Core.NETCore.Warehouse.Prijemka.CreateItem(ID, IDProdukt2, IDKarta2, 1, 4, "", 5, 5, 0) > 0)
+        Assert.Equal(8.0, Stav(IDKarta1))
+        Assert.Equal(4.0, Stav(IDKarta2))
+        ' Weighted average of 5 at 10 and 3 at 20.
+        Assert.Equal(13.75, CDbl(Value("SELECT FIFO_Cena FROM SKLAD_Karty WHERE ID=@ID", IDKarta1)))
+        Using F = Open()
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Dim R = Grd.Rows.Cast(Of UltraGridRow).Single(Function(x) CInt(x.Cells("ID").Value) = ID)
+            Assert.Equal(Core.NETCore.Warehouse.Prijemka.Cislo(ID), R.Cells("Cislo").Value.ToString)
+            Assert.Equal("Příjem dodavatel", R.Cells("Dodavatel").Value.ToString)
+            Assert.Equal(80.0, CDbl(R.Cells("Castka").Value))
+        End Using
+    End Sub
+
+    ''' <summary>An item with no quantity is refused and leaves the card as it was.</summary>
+    <Fact>
+    Public Sub PRIJEMKY_ItemWithoutQuantityIsRefused()
+        Dim ID = Core.NETCore.Warehouse.Prijemka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDDodavatel, -1, Core.NETCore.Warehouse.Enums.DruhPrijmu.BeznyPrijem, New Date(2026, 12, 1))
+        Assert.Equal(-1, Core.NETCore.Warehouse.Prijemka.CreateItem(ID, IDProdukt1, IDKarta1, 1, 0, "", 20, 20, 0))
+        Assert.Equal(5.0, Stav(IDKarta1))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", ID)))
+    End Sub
+End Class
