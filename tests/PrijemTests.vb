@@ -6,7 +6,8 @@ Imports IxleZa.Prijem
 ''' <summary>
 ''' Menu key PRIJEMKY (IxleZa.Prijem.frmList_Prijemky) through 009's own list on the SQL Server
 ''' stand-in: goods received on two items through Core's Warehouse.Prijemka raise both stock cards
-''' and the receipt is listed with its supplier and purchase amount.
+''' and the receipt is listed with its supplier and purchase amount; PRIJATE_ZALOHY_SEZNAM
+''' (frmList_ZalohoveFaktury) lists the suppliers' advance invoices.
 ''' </summary>
 <Collection("Start")>
 Public Class PrijemTests
@@ -30,6 +31,10 @@ Public Class PrijemTests
         For Each F In Application.OpenForms.Cast(Of Form).ToList()
             If TypeOf F Is frmList_Prijemky Then F.Dispose()
         Next
+        For Each F In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf F Is frmList_ZalohoveFaktury Then F.Dispose()
+        Next
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", IDDodavatel)
         Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", IDDodavatel)
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_SkladKarta IN (" & IDKarta1 & ", @ID)", IDKarta2)
         Value("DELETE FROM SKLAD_Karty WHERE ID IN (" & IDKarta1 & ", @ID)", IDKarta2)
@@ -79,5 +84,23 @@ Public Class PrijemTests
         Assert.Equal(-1, Core.NETCore.Warehouse.Prijemka.CreateItem(ID, IDProdukt1, IDKarta1, 1, 0, "", 20, 20, 0))
         Assert.Equal(5.0, Stav(IDKarta1))
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", ID)))
+    End Sub
+
+    <Fact>
+    Public Sub PRIJATE_ZALOHY_SEZNAM_ListsAdvanceInvoicesOnly()
+        ' An advance invoice (kind 14) and an ordinary received invoice (kind 1) of the supplier,
+        ' both made today (the list opens on today's documents).
+        Dim IDZaloha = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, ID_Stredisko, Cislo_Dokladu, Datum, Datum_Vytvoreni, Castka) VALUES (1, 14, @ID, 1, N'ZAL-PRIJ-1', getdate(), getdate(), 500) SELECT SCOPE_IDENTITY()", IDDodavatel))
+        Dim IDFaktura = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, ID_Stredisko, Cislo_Dokladu, Datum, Datum_Vytvoreni, Castka) VALUES (1, 1, @ID, 1, N'FA-PRIJ-1', getdate(), getdate(), 700) SELECT SCOPE_IDENTITY()", IDDodavatel))
+        If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(199) Then Return
+        Using F As New frmList_ZalohoveFaktury
+            F.Show()
+            Application.DoEvents()
+            Dim Rows = Find(Of UltraGrid)(F, "Grd").Rows.Cast(Of UltraGridRow).ToList()
+            Dim R = Rows.Single(Function(x) CInt(x.Cells("ID").Value) = IDZaloha)
+            Assert.Equal("ZAL-PRIJ-1", R.Cells("Cislo_Dokladu").Value.ToString)
+            Assert.Equal(500.0, CDbl(R.Cells("Castka").Value))
+            Assert.DoesNotContain(Rows, Function(x) CInt(x.Cells("ID").Value) = IDFaktura)
+        End Using
     End Sub
 End Class

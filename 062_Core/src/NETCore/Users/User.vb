@@ -393,6 +393,14 @@ Public Class User
         AllMyClients = Omezene_jen_vlastni
         AllMyClientsThisSklad = Omezeni_vlastni_nebo_sklad
         No = Zakazano
+        ' Volby dokladu, jak je jmenuji seznamy prijatych dokladu (009): vse; doklady vlastnich
+        ' kontaktu; stredisko relace (s pripojenymi); stredisko uzivatele (s pripojenymi).
+        Jedoucovlastnik = VlastniDoklady
+        Dodavatel = VlastniKontakty
+        VlastníStředisko = VlastniStredisko
+        VlastníNadřízenéSložkyPříslušnéBuněčnéInformace = VlastniStrediskoAPripojene
+        PřirazenéKontaktní = VlastniStrediskoUzivatele
+        JejichNadřízeneŽivnostníkyBuňkyInformace = VlastniStrediskoUzivateleAPripojene
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

@@ -17,4 +17,15 @@ Namespace NETCore.Doklady.Prijate.Enums
         PolozkaSkladova = Zbozi
     End Enum
 
+    ''' <summary>Jak se prijaty doklad otevre (PCLDoklady.Open): normalne, nebo se v okne dodaciho
+    ''' listu hned spusti import polozek z objednavek, ze souboru nebo carovych kodu.</summary>
+    Public Enum OpenType
+        Nedefinovano = -1
+        Normal = 0
+        FormDefault = 0
+        BeginImport_Objednavky = 1
+        BeginImport_XML = 2
+        BeginImport_CarKod = 3
+    End Enum
+
 End Namespace

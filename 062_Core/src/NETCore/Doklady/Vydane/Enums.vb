@@ -76,4 +76,15 @@ Namespace NETCore.Doklady.Vydane.Enums
         Zbozi = 1
     End Enum
 
+    ''' <summary>Druh noveho prijateho dokladu, ktery zaklada cast Prijem (009, PCLDoklady.Add, frmAddDoklad):
+    ''' faktura (beznou uhradou), dodaci list nebo zalohova faktura; cisla jako Core.Shared Druhy.</summary>
+    Public Enum TypyPrijatychFaktur
+        Fakura = 1
+        FAKTURA = 1
+        bezneUhrazena = 1
+        DodaciList = 15
+        DODACI_LIST = 15
+        Zaloha = 14
+    End Enum
+
 End Namespace
