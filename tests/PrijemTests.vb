@@ -7,13 +7,14 @@ Imports IxleZa.Prijem
 ''' Menu key PRIJEMKY (IxleZa.Prijem.frmList_Prijemky) through 009's own list on the SQL Server
 ''' stand-in: goods received on two items through Core's Warehouse.Prijemka raise both stock cards
 ''' and the receipt is listed with its supplier and purchase amount; PRIJATE_ZALOHY_SEZNAM
-''' (frmList_ZalohoveFaktury) lists the suppliers' advance invoices.
+''' (frmList_ZalohoveFaktury) lists the suppliers' advance invoices; the quick receipt of a product
+''' (frmFastAdd, as PCLPrijemky.FastInventaryAdd opens it) books it on a new receipt and its card.
 ''' </summary>
 <Collection("Start")>
 Public Class PrijemTests
     Implements IDisposable
 
-    Private ReadOnly IDDodavatel, IDProdukt1, IDProdukt2, IDKarta1, IDKarta2 As Integer
+    Private ReadOnly IDDodavatel, IDSkupina, IDProdukt1, IDProdukt2, IDKarta1, IDKarta2 As Integer
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
@@ -21,7 +22,8 @@ Public Class PrijemTests
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
         ' Two products of a supplier, each with a card in warehouse 1: 5 pieces at 10 and none.
         IDDodavatel = CInt(Value("INSERT INTO SYSTEM_KONTAKTY (NazevFirmy, JeDodavatel_Zkratka) VALUES (N'Příjem dodavatel', N'PRD') SELECT SCOPE_IDENTITY()"))
-        IDProdukt1 = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_Dodavatel) VALUES (2, N'PRIJ-1', @ID) SELECT SCOPE_IDENTITY()", IDDodavatel))
+        IDSkupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'PRIJ-1') SELECT SCOPE_IDENTITY()"))
+        IDProdukt1 = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, ID_Dodavatel) VALUES (2, " & IDSkupina & ", N'PRIJ-1', @ID) SELECT SCOPE_IDENTITY()", IDDodavatel))
         IDProdukt2 = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_Dodavatel) VALUES (2, N'PRIJ-2', @ID) SELECT SCOPE_IDENTITY()", IDDodavatel))
         IDKarta1 = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, 5, 10) SELECT SCOPE_IDENTITY()", IDProdukt1))
         IDKarta2 = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, 0, 0) SELECT SCOPE_IDENTITY()", IDProdukt2))
@@ -39,6 +41,7 @@ Public Class PrijemTests
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_SkladKarta IN (" & IDKarta1 & ", @ID)", IDKarta2)
         Value("DELETE FROM SKLAD_Karty WHERE ID IN (" & IDKarta1 & ", @ID)", IDKarta2)
         Value("DELETE FROM SKLAD_Produkty WHERE ID_Dodavatel=@ID", IDDodavatel)
+        Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID", IDSkupina)
         Value("DELETE FROM SYSTEM_KONTAKTY WHERE ID=@ID", IDDodavatel)
     End Sub
 
@@ -102,5 +105,43 @@ Public Class PrijemTests
             Assert.Equal(500.0, CDbl(R.Cells("Castka").Value))
             Assert.DoesNotContain(Rows, Function(x) CInt(x.Cells("ID").Value) = IDFaktura)
         End Using
+    End Sub
+
+    ''' <summary>Opens the quick receipt of product 1 as PCLPrijemky.FastInventaryAdd does, with Krok in it.</summary>
+    Private Function RychlyPrijem(Krok As Action(Of Form), ParamArray Dalsi() As Action(Of Form)) As List(Of String)
+        Return Dialogy(Sub()
+                           Using frm As New frmFastAdd(IDProdukt1)
+                               frm.ShowDialog()
+                           End Using
+                       End Sub, {Krok}.Concat(Dalsi).ToArray())
+    End Function
+
+    Private Shared Function Zadat(Mnozstvi As Double, Cena As Double) As Action(Of Form)
+        Return Sub(Dlg)
+                   Find(Of Ixleza.Controls.INumericEditor)(Dlg, "nmPozadavek").Value = Mnozstvi
+                   Find(Of Ixleza.Controls.INumericEditor)(Dlg, "nmCena").Value = Cena
+                   Klik(Find(Of Control)(Dlg, "BtnOK"))
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub RychlyPrijem_BooksAReceiptAndRaisesTheCard()
+        RychlyPrijem(Zadat(3, 20))
+        Dim ID = CInt(Value("SELECT max(ID) FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", IDDodavatel))
+        Assert.Equal(1, CInt(Value("SELECT ID_Sklad FROM DOKLADY_Prijemky WHERE ID=@ID", ID)))
+        Assert.Equal(99, CInt(Value("SELECT ID_DruhPrijmu FROM DOKLADY_Prijemky WHERE ID=@ID", ID)))
+        Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi_Prijem FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", ID)))
+        Assert.Equal(8.0, Stav(IDKarta1))
+    End Sub
+
+    ''' <summary>Quantity and price are required: without them nothing is booked.</summary>
+    <Fact>
+    Public Sub RychlyPrijem_QuantityAndPriceAreRequired()
+        Dim Texty = RychlyPrijem(Zadat(0, 20), Odpoved(DialogResult.OK))
+        Assert.Contains("Množství je povinné.", String.Join(" ", Texty))
+        Texty = RychlyPrijem(Zadat(3, 0), Odpoved(DialogResult.OK))
+        Assert.Contains("Nákupní/skladová cena je povinná.", String.Join(" ", Texty))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", IDDodavatel)))
+        Assert.Equal(5.0, Stav(IDKarta1))
     End Sub
 End Class

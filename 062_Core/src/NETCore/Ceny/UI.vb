@@ -14,5 +14,18 @@ Public Class UI
         f.ShowDialog()
     End Sub
 
+    Private Shared iInterface As IxlezaInterface_SpravaCen = Nothing
+
+    ''' <summary>Prevezme okna spravy cen casti Ceny (043, PCL), jak je pri startu preda MapClasses.</summary>
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_SpravaCen)
+        iInterface = Value
+    End Sub
+
+    Public Shared ReadOnly Property GetInterface As IxlezaInterface_SpravaCen
+        Get
+            Return iInterface
+        End Get
+    End Property
+
 End Class
 End Namespace

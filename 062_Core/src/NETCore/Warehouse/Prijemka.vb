@@ -31,6 +31,24 @@ Public Class Prijemka
         Return ZapsatPolozku(IDPrijemka, IDProdukt, IDSkladKarta, IDMJ, Mnozstvi, 0, Poznamka, CenaSkladova)
     End Function
 
+    ''' <summary>
+    ''' Zalozi dnesni prijemku od dodavatele IDDodavatel do skladu IDSklad bez objednavky (rychly
+    ''' prijem 009); JeInterni ji oznaci jako interni. Vraci jeji ID (-1 pri chybe).
+    ''' </summary>
+    Public Shared Function CreateInternal(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDodavatel As Integer, ByVal Druh As Enums.DruhPrijmu, ByVal IDSklad As Integer, ByVal JeInterni As Boolean) As Integer
+        Dim ID As Integer = Zalozit(Enums.DruhPohybu.Prijem, Session, IDDodavatel, IDDodavatel, Druh, -1, IDSklad, -1, Date.Today)
+        If ID > 0 AndAlso JeInterni Then
+            Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET Je_Interni=1 WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End If
+        Return ID
+    End Function
+
     ''' <summary>Zalozi skladovy doklad daneho pohybu; vraci jeho ID, -1 pri chybe.</summary>
     Friend Shared Function Zalozit(ByVal Pohyb As Enums.DruhPohybu, ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDodavatel As Integer, ByVal IDPrijemce As Integer,
                                    ByVal DruhPrijmu As Integer, ByVal DruhVydeje As Integer, ByVal IDSklad As Integer, ByVal IDObjednavka As Integer, ByVal Datum As Date) As Integer

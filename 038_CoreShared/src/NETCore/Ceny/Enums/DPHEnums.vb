@@ -6,6 +6,7 @@ Public Enum RefferencePriceLevel
   GroupLevel1 = 1
   GroupLevel2 = 2
     Level1 = 1
+    SkupinovaCena = GroupLevel1
 End Enum
 
 ''' <summary>

@@ -8,5 +8,7 @@ Public Enum DruhPrijmu
     InventurniZapis = 11
     InterniPrevod = 12
     PrijemZVyroby = 13
+    ''' <summary>Ostatni prijmy (rychly prijem 009), jako ostatni vydej (DruhVydeje.OstatniVydej 99).</summary>
+    OstatniPrijmy = 99
 End Enum
 End Namespace
