@@ -22,8 +22,6 @@ Public Class LevelLock
         Level4_FormalniSpravnost = 4
         Level6_Zauctovani = 6
         Level7_SchvaleniUhrady = 7
-        ''' <summary>Prijem zbozi na sklad (009: prevod chyb prijmu, seznam dodacich listu); uroven 5 zadna jina volba nema.</summary>
-        Prijem = 5
     End Enum
 
     Public Shared Function LockState(ByVal IDDoklad As Integer, ByVal Level As LevelLockLevels) As Boolean
