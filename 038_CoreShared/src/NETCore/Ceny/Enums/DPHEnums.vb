@@ -11,6 +11,7 @@ Public Enum RefferencePriceLevel
     ' Pravidla referencnich cen, jak je uklada cast Ceny (043): prvni a druha cena.
     SollaviaCena = 1
     ProjektovaCena = 2
+    SkupinovaCena = GroupLevel1
 End Enum
 
 ''' <summary>

@@ -19,5 +19,7 @@ Public Enum EventsPrivate
     DatabaseChanged = 10
     ''' <summary>Protokol behu automatu EDI (023 PCL.EDIAutomatedImport).</summary>
     EDIAutomaterProtocol = 11
+    ''' <summary>Vyhlaseni aktualizace dat (seznam prijemek 009 nacte seznam znovu).</summary>
+    VyhlaseniAktualizace = 12
 End Enum
 End Namespace
