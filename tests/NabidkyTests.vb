@@ -8,7 +8,8 @@ Imports Infragistics.Win.UltraWinToolbars
 ''' 036 Nabidky on the SQL Server stand-in: offers from suppliers (NABIDKY_DODAVATEL) added through
 ''' the list's Add tool and card with a goods and a text item, then edited; a cancelled new offer
 ''' leaves nothing; offers to customers (NABIDKY_ODBERATEL) as Core creates them, listed for their
-''' customer and deleted from the list.
+''' customer and deleted from the list; a customer offer added through the list's Add tool and its
+''' card with two text items, opened again, and not started without a customer.
 ''' </summary>
 <Collection("Start")>
 Public Class NabidkyTests
@@ -196,5 +197,73 @@ Public Class NabidkyTests
         Assert.Empty(Odberatele())
         Assert.Equal(0, CInt(Value("SELECT COUNT(*) FROM NABIDKY WHERE ID=@ID", IDs(1))))
         Assert.Equal(1, CInt(Value("SELECT COUNT(*) FROM NABIDKY WHERE ID=@ID", IDs(0))))
+    End Sub
+    <Fact>
+    Public Sub NovaNabidkaOdberateli()
+        ' NABIDKY_ODBERATEL Add, as MapClasses hands PCLNabidky to Core: the customer is chosen,
+        ' the card opens, two text items go in, OK saves it with a number and the list shows it;
+        ' opened again from the list, the card shows the customer and both items.
+        Core.NETCore.Nabidky.Odberatele.Nabidka.SetNew(IxleZa.Nabidky.Odberatele.PCLNabidky.GetNew)
+        Dim F As New IxleZa.Nabidky.Odberatele.FrmNabidky
+        F.Show()
+        Dim Seznam = Find(Of IxleZa.Nabidky.Odberatele.Nabidky)(F, "NABIDKY1")
+        Dim Texty = {"Doprava 036", "Montáž 036"}
+        Dim Pocet = 0
+        Dialogs(Sub() ClickTool(Seznam, "Add"),
+                Sub(D)
+                    Select Case D.GetType.Name
+                        Case "frmAddNabidka"
+                            Find(Of Ixleza.Partneri.ctlPartner)(D, "AX_Zakaznik1").IDKontakt = Partneri(0)
+                            Find(Of Button)(D, "BtnOK").PerformClick()
+                        Case "NabidkaOdberatel"
+                            Dim Polozky = Find(Of IxleZa.Nabidky.Odberatele.Nabidka_Polozky)(D, "Nabidka_Polozky1")
+                            ClickTool(Polozky, "Add_Text")
+                            ClickTool(Polozky, "Add_Text")
+                            Assert.Equal(2, Find(Of UltraGrid)(Polozky, "Grd").Rows.Count)
+                            Find(Of Button)(D, "BtnOK").PerformClick()
+                        Case "Add_Polozka_text"
+                            Find(Of Control)(D, "TxtPolozka").Text = Texty(Pocet)
+                            Pocet += 1
+                            Find(Of Ixleza.Controls.INumericEditor)(D, "nm_MJ_PredSlevou_BezDPH").Value = 250
+                            Find(Of Button)(D, "BtnOK").PerformClick()
+                    End Select
+                End Sub)
+        Dim ID = CInt(Value("SELECT ID FROM NABIDKY WHERE ID_Odberatel=@ID", Partneri(0)))
+        Assert.NotEqual("", CStr(Value("SELECT Cislo FROM NABIDKY WHERE ID=@ID", ID) & "").Trim)
+        Assert.Equal(2, CInt(Value("SELECT COUNT(*) FROM NABIDKY_Polozky WHERE ID_Nabidka=@ID AND Nazev_2 IN (N'Doprava 036', N'Montáž 036')", ID)))
+        Dim Grid = Find(Of UltraGrid)(Seznam, "Grd")
+        Assert.Contains(ID, Grid.Rows.Cast(Of UltraGridRow).Select(Function(r) CInt(r.Cells("ID").Value)))
+
+        Vybrat(Grid, ID)
+        Dialogs(Sub() ClickTool(Seznam, "Edit"),
+                Sub(D)
+                    Assert.Equal("Test 036 Alfa", Find(Of Control)(Find(Of IxleZa.Vydej.ctlOdberatel)(D, "CtlOdberatel1"), "txtNazev").Text)
+                    Assert.Equal(2, Find(Of UltraGrid)(Find(Of IxleZa.Nabidky.Odberatele.Nabidka_Polozky)(D, "Nabidka_Polozky1"), "Grd").Rows.Count)
+                    Find(Of Button)(D, "BtnStorno").PerformClick()
+                End Sub)
+        Assert.Equal(1, CInt(Value("SELECT COUNT(*) FROM NABIDKY WHERE ID=@ID", ID)))
+    End Sub
+
+    <Fact>
+    Public Sub NabidkaOdberateliBezOdberatele()
+        ' A customer offer is not started without a customer: OK with no partner warns; cancelling
+        ' the dialog then leaves no offer.
+        Core.NETCore.Nabidky.Odberatele.Nabidka.SetNew(IxleZa.Nabidky.Odberatele.PCLNabidky.GetNew)
+        Dim Pred = CInt(Value("SELECT COUNT(*) FROM NABIDKY"))
+        Dim Varovani = ""
+        Dim Vysledek = 0
+        Dialogs(Sub() Vysledek = Core.NETCore.Nabidky.Odberatele.Nabidka.GetNew.Add(),
+                Sub(D)
+                    If D.GetType.Name = "frmAddNabidka" Then
+                        Find(Of Button)(D, "BtnOK").PerformClick()
+                        Find(Of Button)(D, "BtnStorno").PerformClick()
+                    Else
+                        Varovani = Zprava(D)
+                        D.Close()
+                    End If
+                End Sub)
+        Assert.Contains("Vyberte partnera", Varovani)
+        Assert.Equal(-1, Vysledek)
+        Assert.Equal(Pred, CInt(Value("SELECT COUNT(*) FROM NABIDKY")))
     End Sub
 End Class

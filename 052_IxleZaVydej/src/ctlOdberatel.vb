@@ -11,6 +11,7 @@ Partial Public Class ctlOdberatel
         DOKLADY = 0
         DOKLADY_Prijemky = 1
         OBJEDNAVKY = 2
+        NABIDKY = 3
     End Enum
 
     Private iTable As TableEnum = TableEnum.DOKLADY
@@ -35,6 +36,8 @@ Partial Public Class ctlOdberatel
                 Return "DOKLADY_Prijemky"
             Case ctlOdberatel.TableEnum.OBJEDNAVKY
                 Return "OBJEDNAVKY"
+            Case ctlOdberatel.TableEnum.NABIDKY
+                Return "NABIDKY"
             Case Else
                 Return "DOKLADY"
         End Select
@@ -106,6 +109,8 @@ Partial Public Class ctlOdberatel
                 sID_Kontakt = "ID_Dodavatel"
             Case ctlOdberatel.TableEnum.OBJEDNAVKY
                 sID_Kontakt = "ID_Kontakt"
+            Case ctlOdberatel.TableEnum.NABIDKY
+                sID_Kontakt = "ID_Odberatel"
         End Select
 
 
@@ -315,5 +320,9 @@ Partial Public Class ctlOdberatel
             ' save happened.
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
+    End Sub
+    ''' <summary>The customer offer card (036) loads its offer by ID alone.</summary>
+    Public Sub Nacist(ByVal IDNabidka As Integer)
+        Nacist(IDNabidka, TableEnum.NABIDKY)
     End Sub
 End Class

@@ -48,6 +48,8 @@ Public Class ctlPrijemce
                 Return "DOKLADY_Prijemky"
             Case TableEnum.OBJEDNAVKY
                 Return "OBJEDNAVKY"
+            Case TableEnum.NABIDKY
+                Return "NABIDKY"
         End Select
     End Function
 
@@ -55,6 +57,7 @@ Public Class ctlPrijemce
         DOKLADY = 0
         DOKLADY_Prijemky = 1
         OBJEDNAVKY = 2
+        NABIDKY = 3
     End Enum
 
 #Region "Vlastnosti"
@@ -119,6 +122,9 @@ Public Class ctlPrijemce
                     sFLDPrijemce = "ID_Prijemce"
                 Case TableEnum.OBJEDNAVKY
                     sFLDOdberatel = "ID_Kontakt" ' výchozí hodnota z kontaktů
+                    sFLDPrijemce = "ID_Prijemce"
+                Case TableEnum.NABIDKY
+                    sFLDOdberatel = "ID_Odberatel"
                     sFLDPrijemce = "ID_Prijemce"
             End Select
 
@@ -402,5 +408,9 @@ Public Class ctlPrijemce
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
 
+    End Sub
+    ''' <summary>The customer offer card (036) loads its offer by ID alone.</summary>
+    Public Sub Nacist(ByVal IDNabidka As Integer)
+        Nacist(IDNabidka, TableEnum.NABIDKY)
     End Sub
 End Class

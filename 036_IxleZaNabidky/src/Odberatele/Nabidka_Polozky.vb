@@ -109,11 +109,11 @@ Namespace Odberatele
 
             ' These names must match the column names and aliases in the query in Nacist, or the
             ' lookup fails.
-            e.Layout.Bands(0).Columns("Polozka").Header.Caption = [Shared].Translator.LocalizedString(100)
-            e.Layout.Bands(0).Columns("Mnozstvi").Header.Caption = [Shared].Translator.LocalizedString(101)
-            e.Layout.Bands(0).Columns("Poznamka").Header.Caption = [Shared].Translator.LocalizedString(102)
-            e.Layout.Bands(0).Columns("Cena_MJ").Header.Caption = [Shared].Translator.LocalizedString(104)
-            e.Layout.Bands(0).Columns("Cena_Celkem").Header.Caption = [Shared].Translator.LocalizedString(105)
+            e.Layout.Bands(0).Columns("Polozka").Header.Caption = Translator.LocalizedString(100)
+            e.Layout.Bands(0).Columns("Mnozstvi").Header.Caption = Translator.LocalizedString(101)
+            e.Layout.Bands(0).Columns("Poznamka").Header.Caption = Translator.LocalizedString(102)
+            e.Layout.Bands(0).Columns("Cena_MJ").Header.Caption = Translator.LocalizedString(104)
+            e.Layout.Bands(0).Columns("Cena_Celkem").Header.Caption = Translator.LocalizedString(105)
 
             e.Layout.Bands(0).Columns("Polozka").CellAppearance.TextHAlign = Infragistics.Win.HAlign.Left
             e.Layout.Bands(0).Columns("Mnozstvi").CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
@@ -264,7 +264,7 @@ Namespace Odberatele
         Private Sub Delete()
             If Grd.Selected.Rows.Count = 0 Then Exit Sub
             ' Nothing is deleted unless the user answers Yes.
-            If Ixleza.Controls.UI.MsgboxTranslated([Shared].Translator.LocalizedString(151), MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then
+            If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(151), MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then
                 Exit Sub
             End If
 

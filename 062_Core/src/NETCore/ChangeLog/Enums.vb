@@ -19,5 +19,9 @@ Public Enum RecordTypes
     PokladniDoklad = 17
     ''' <summary>Objednavka u dodavatele (053).</summary>
     Objednavka_Dodavatel = 20
+    ''' <summary>Textova polozka nabidky odberateli (036).</summary>
+    NEW_NABIDKY_POLOZKA = 36
+    ''' <summary>Polozka zbozi nabidky odberateli (036), s cenou z ceniku.</summary>
+    _CeníkPoložky = 37
 End Enum
 End Namespace

@@ -35,7 +35,19 @@ Public Class Nabidka
             cm.Parameters.AddWithValue("@Stredisko", IDStredisko)
             cm.Parameters.AddWithValue("@Datum", Datum)
             cm.Parameters.AddWithValue("@Mena", Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
-            Return CInt(cm.ExecuteScalar)
+            Dim ID As Integer = CInt(cm.ExecuteScalar)
+            ' Adresy odberatele a prijemce z jejich karet, jak je karta nabidky (ctlOdberatel,
+            ' ctlPrijemce) cte a uklada.
+            Dim Odb = Partneri.Partner.PartnerInfo(IDOdberatel, -1), Prj = Partneri.Partner.PartnerInfo(IDPrijemce, -1)
+            Dim cu As New SqlCommand("UPDATE NABIDKY SET Adresa_ODB_Nazev=@ON, Adresa_ODB_Ulice=@OU, Adresa_ODB_Mesto=@OM, Adresa_ODB_PSC=@OP, Adresa_ODB_Stat=@OS, Adresa_ODB_ICO=@OI, Adresa_ODB_DIC=@OD, ODB_Telefon=@OT, " &
+                                     "Adresa_PRJ_Nazev=@PN, Adresa_PRJ_Ulice=@PU, Adresa_PRJ_Mesto=@PM, Adresa_PRJ_PSC=@PP, Adresa_PRJ_Stat=@PS, PRJ_Telefon=@PT WHERE ID=@ID", cn)
+            For Each v In New Dictionary(Of String, String) From {{"@ON", Odb.NazevFirmy}, {"@OU", Odb.Adresa_Ulice}, {"@OM", Odb.Adresa_Mesto}, {"@OP", Odb.Adesa_PSC}, {"@OS", Odb.Adresa_Stat}, {"@OI", Odb.nums_ICO}, {"@OD", Odb.nums_DIC}, {"@OT", Odb.kontakt_Telefon},
+                            {"@PN", Prj.NazevFirmy}, {"@PU", Prj.Adresa_Ulice}, {"@PM", Prj.Adresa_Mesto}, {"@PP", Prj.Adesa_PSC}, {"@PS", Prj.Adresa_Stat}, {"@PT", Prj.kontakt_Telefon}}
+                cu.Parameters.AddWithValue(v.Key, If(v.Value, ""))
+            Next
+            cu.Parameters.AddWithValue("@ID", ID)
+            cu.ExecuteNonQuery()
+            Return ID
         End Using
     End Function
 

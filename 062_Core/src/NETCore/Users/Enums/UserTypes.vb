@@ -38,5 +38,7 @@ Public Enum UserTypes
     AllEmployees = Employee
     ''' <summary>Podpora (zpetne listy 027): zamestnanci, jako Employee.</summary>
     Support = Employee
+    ''' <summary>Vyrizujici nabidky odberateli (036): vsechny osoby, jako All.</summary>
+    SupervisorUser = All
 End Enum
 End Namespace
