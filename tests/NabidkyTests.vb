@@ -39,6 +39,7 @@ Public Class NabidkyTests
             If f.GetType.Assembly Is GetType(IxleZa.Nabidky.Nabidky).Assembly Then f.Dispose()
         Next
         For Each ID In Partneri
+            Value("DELETE FROM SYSTEM_ChangeLog WHERE RecordType IN (36, 37) AND ID_Record IN (SELECT P.ID FROM NABIDKY_Polozky P JOIN NABIDKY N ON N.ID=P.ID_Nabidka WHERE N.ID_Odberatel=@ID)", ID)
             Value("DELETE FROM NABIDKY_Polozky WHERE ID_Nabidka IN (SELECT ID FROM NABIDKY WHERE ID_Kontakt=@ID OR ID_Odberatel=@ID)", ID)
             Value("DELETE FROM NABIDKY WHERE ID_Kontakt=@ID OR ID_Odberatel=@ID", ID)
             Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", ID)
