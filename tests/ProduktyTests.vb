@@ -5,7 +5,9 @@ Imports Core.Login.Enums
 ''' 022 Produkty's jobs through its own screens on the SQL Server stand-in: the archiving of
 ''' product groups from a file (tool tools_Archivace), both ways, the import of the groups'
 ''' identifiers (Import_Identif), the correction of their codes and brands (ImportOprava) and the
-''' import of the warehouse structure (ImportStrukturaSkladu).
+''' import of the warehouse structure (ImportStrukturaSkladu), the product list by the warehouse
+''' structure (SKLAD_SEZNAM_PODCISEL) and the imports of replacements (ImportNahrad) and of linked
+''' surcharges (ImportVazanychKaret).
 ''' </summary>
 <Collection("Start")>
 Public Class ProduktyTests
@@ -19,6 +21,10 @@ Public Class ProduktyTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Const Nase = " IN (SELECT ID FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022%')"
+        Value("DELETE FROM SKLAD_Produkty_Nahrady WHERE ID_Produkt" & Nase & " OR ID_Nahrada" & Nase)
+        Value("DELETE FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt" & Nase & " OR ID_Produkt_Vazany" & Nase)
+        Value("DELETE FROM SKLAD_Produkty_Ceny WHERE ID_Produkt" & Nase)
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022%'")
         For Each t In {"SKLAD_CIS_Nazvy", "SKLAD_CIS_Sortimenty", "SKLAD_CIS_ProduktoveSkupiny"}
             Value("DELETE FROM " & t & " WHERE Nazev LIKE 'T022%'")
@@ -101,5 +107,52 @@ Public Class ProduktyTests
         Assert.Equal(2, CInt(Value("SELECT COUNT(*) FROM SKLAD_CIS_ProduktoveSkupiny WHERE Nazev LIKE 'T022%'")))
         Assert.Equal("T022 Sk|T022 Pod|T022 Sort2", CStr(Value("SELECT G.Nazev + '|' + P.Nazev + '|' + S.Nazev FROM SKLAD_CIS_Nazvy N JOIN SKLAD_CIS_Sortimenty S ON S.ID=N.ID_Sortiment " &
             "JOIN SKLAD_CIS_ProduktoveSkupiny P ON P.ID=S.ID_Skupina AND P.ID_Level=2 JOIN SKLAD_CIS_ProduktoveSkupiny G ON G.ID=P.ID_Parent AND G.ID_Level=1 WHERE N.Nazev='T022 Nazev2'")))
+    End Sub
+
+    <Fact>
+    Public Sub SkladSeznamPodcisel_ProductsOfChosenGroupAndFound()
+        Dim Sk = CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, Nazev) VALUES (1, 'T022 Sk'); SELECT SCOPE_IDENTITY()"))
+        Dim A = Skupina("T022A", 0), B = Skupina("T022B", 0)
+        Value("UPDATE SKLAD_Produkty SET ID_Level=1, ID_Skupina=" & Sk & " WHERE ID=" & A)
+        Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent, ID_Level) VALUES ('T022A-1', " & A & ", 2), ('T022B-1', " & B & ", 2)")
+        Using F As New IxleZa.Produkty.frmList_Produkty
+            F.Show()
+            Dim Strom = Find(Of Ixleza.Controls.ITreeView)(F, "treeStructure"), Grd = Find(Of Core.IxleZaGrid)(F, "Grd")
+            Dim Kody = Function() Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Select(Function(r) CStr(r.Cells("Kod_Produktu").Value)).Where(Function(k) k.StartsWith("T022")).ToList
+            ' The group of the structure lists the products of its cards only.
+            Strom.SelectedNode = Strom.Nodes("-1_L0").Nodes(Sk & "_L1")
+            Assert.Equal({"T022A-1"}, Kody())
+            ' The root lists all; the search narrows them to the code.
+            Strom.SelectedNode = Strom.Nodes("-1_L0")
+            Assert.Equal({"T022A-1", "T022B-1"}, Kody())
+            Find(Of TextBox)(F, "txtHledat").Text = "T022B"
+            Find(Of Button)(F, "btnHledat").PerformClick()
+            Assert.Equal({"T022B-1"}, Kody())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ImportNahrad_ReplacementsOfExistingGroupsAdded()
+        Dim A = Skupina("T022A", 0), B = Skupina("T022B", 0)
+        ' The second row's replacement does not exist: the row is skipped.
+        Importovat(New IxleZa.Produkty.Import_Zameny, "Cislo;Znacka;Zamena;ZnackaZameny;Pozn" & vbCrLf & "T022A;TB022;T022B;TB022;P1" & vbCrLf & "T022A;TB022;T022X;TB022;P2" & vbCrLf,
+                   {"cbo_CisloSkupiny:Cislo", "cbo_Vyrobce:Znacka", "cbo_CisloSkupiny_Zamena:Zamena", "cbo_Vyrobce_Zamena:ZnackaZameny", "cbo_Poznamka:Pozn"})
+        Assert.Equal(B & "|P1", CStr(Value("SELECT CAST(ID_Nahrada AS varchar) + '|' + Poznamka FROM SKLAD_Produkty_Nahrady WHERE ID_Produkt=" & A)))
+        Assert.Equal(1, CInt(Value("SELECT COUNT(*) FROM SKLAD_Produkty_Nahrady WHERE ID_Produkt=" & A)))
+    End Sub
+
+    <Fact>
+    Public Sub ImportVazanychKaret_SurchargeServiceMadeAndLinked()
+        Dim A = Skupina("T022A", 0)
+        ' The second row names a group that does not exist: nothing is linked for it.
+        ' The surcharge goes on the group itself, not on a supplier's card.
+        Dim F As New IxleZa.Produkty.Import_VazaneProdukty
+        Find(Of CheckBox)(F, "chkDodavatel").Checked = False
+        Importovat(F, "Cislo;Znacka;Kod;Nazev;Cena" & vbCrLf & "T022A;TB022;T022S;Priplatek;12" & vbCrLf & "T022X;TB022;T022S;Priplatek;12" & vbCrLf,
+                   {"cbo_CisloSkupiny:Cislo", "cbo_Vyrobce:Znacka", "cbo_PriplatekKod:Kod", "cbo_PriplatekNazev:Nazev", "cbo_PriplatekCena:Cena"})
+        Dim S = CInt(Value("SELECT ID FROM SKLAD_Produkty WHERE Kod_Zbozi='T022S' AND Je_Sluzba=1"))
+        Assert.Equal(12.0, CDbl(Value("SELECT Cena_Prodejni FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND isnull(ID_Area,-1)=-1 AND ID_Produkt=" & S)))
+        Assert.Equal(S & "|12|1", CStr(Value("SELECT CAST(ID_Produkt_Vazany AS varchar) + '|' + CAST(Cena AS varchar) + '|' + CAST(Mnozstvi AS varchar) FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt=" & A)))
+        Assert.Equal(1, CInt(Value("SELECT COUNT(*) FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt_Vazany=" & S)))
     End Sub
 End Class

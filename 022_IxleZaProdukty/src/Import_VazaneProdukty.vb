@@ -10,7 +10,7 @@ Public Class Import_VazaneProdukty
     Public Sub New()
         InitializeComponent()
         Core.NETCore.Partneri.Dodavatel.UI.GetList_Dodavatele(cboDodavatel, -1, True, True)
-        WorldRegions.UI.FillListOfCountries(cboStat, -1, True, "<Libovolný stát>")
+        WorldRegions.UI.FillListOfSupportedCountries(cboStat, -1, True, "<Libovolný stát>")
         Loaded = True
 
         SetProgress()

@@ -15,7 +15,7 @@ Public Class Import_VazaneProdukty_Zbozi
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
         Core.NETCore.Partneri.Dodavatel.UI.GetList_Dodavatele(cboDodavatel, -1, True, True)
-        Core.NETCore.WorldRegions.UI.FillListOfCountries(cboStat, -1, True, "<Libovolný stát>")
+        Core.NETCore.WorldRegions.UI.FillListOfSupportedCountries(cboStat, -1, True, "<Libovolný stát>")
         Loaded = True
 
         SetProgress()

@@ -69,6 +69,19 @@ Namespace Infragistics.Win.UltraWinTree
                 Value = v
             End If
         End Sub
+        Public Sub BeginEdit()
+            EnterEditMode()
+        End Sub
+        ''' <summary>Ends the edit: Cancel drops the typed text, otherwise as ExitEditMode.</summary>
+        Public Sub EndEdit(cancel As Boolean)
+            If cancel AndAlso _editor IsNot Nothing Then
+                Dim ed = _editor
+                _editor = Nothing
+                ed.Parent?.Controls.Remove(ed)
+                ed.Dispose()
+            End If
+            ExitEditMode()
+        End Sub
     End Class
 
     Public Class UltraTreeNodeColumnLayoutInfo

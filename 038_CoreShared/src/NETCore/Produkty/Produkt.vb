@@ -173,6 +173,10 @@ Namespace NETCore.Produkty
     _NA = -1
     Service = 0
     Goods = 1
+    ' Import_VazaneProdukty links a surcharge service as a separate item, Import_VazaneProdukty_Zbozi
+    ' links goods at a fixed price.
+    Separate = Service
+    Fixed = Goods
   End Enum
 
   ''' <summary>

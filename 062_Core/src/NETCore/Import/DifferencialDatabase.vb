@@ -64,6 +64,49 @@ Public Class DifferencialDatabase
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Radky importu zapisovane po davkach: AddRow_* je sbira, a jakmile jich je Velikost, zapise je
+    ''' (OnSaveBatch je pak True); CommitAndClear zapise zbytek.
+    ''' </summary>
+    Public Class InsertBatch
+        Private ReadOnly Velikost As Integer
+        Private ReadOnly Radky As New List(Of Object())
+        Private Ulozeno As Boolean
+
+        Public Sub New(ByVal Velikost As Integer)
+            Me.Velikost = Math.Max(1, Velikost)
+        End Sub
+
+        ''' <summary>Radek importu zamen: skupina a znacka, jeji zamena (nahrada) se znackou a poznamka.</summary>
+        Public Sub AddRow_ImportReplacing(ByVal Overeno As Boolean, ByVal IDSession As Integer, ByVal Skupina As String, ByVal SkupinaZamena As String, ByVal Vyrobce As String, ByVal VyrobceZamena As String, ByVal Poznamka As String)
+            Radky.Add({IDSession, Skupina, SkupinaZamena, Vyrobce, VyrobceZamena, Poznamka, If(Overeno, 1, 0)})
+            Ulozeno = False
+            If Radky.Count >= Velikost Then CommitAndClear() : Ulozeno = True
+        End Sub
+
+        ''' <summary>True, kdyz posledni AddRow_* zapsal davku.</summary>
+        Public ReadOnly Property OnSaveBatch As Boolean
+            Get
+                Return Ulozeno
+            End Get
+        End Property
+
+        Public Sub CommitAndClear()
+            For Each r In Radky
+                Dim cm As New SqlCommand("INSERT INTO IMPORT_DiffDatabase (IDSession, Skupina, Skupina2, Vyrobce, Vyrobce2, Poznamka, Overeno) VALUES (@S, @Skupina, @Skupina2, @Vyrobce, @Vyrobce2, @Poznamka, @Overeno)", Database.Connection)
+                Try
+                    For i As Integer = 0 To 6
+                        cm.Parameters.AddWithValue({"@S", "@Skupina", "@Skupina2", "@Vyrobce", "@Vyrobce2", "@Poznamka", "@Overeno"}(i), r(i))
+                    Next
+                    cm.ExecuteNonQuery()
+                Finally
+                    Database.Close(cm)
+                End Try
+            Next
+            Radky.Clear()
+        End Sub
+    End Class
+
     ''' <summary>Smaze radky relace; -1 smaze vsechny relace.</summary>
     Public Shared Sub ClearDifferentialDatabase(ByVal IDSession As Integer)
         ImportResult.Run("DELETE FROM IMPORT_DiffDatabase WHERE @S=-1 OR IDSession=@S", IDSession, -1)

@@ -84,5 +84,48 @@ Public Class Produkt
         Next
         Return r
     End Function
+    ''' <summary>Odstrani vsechny vazane polozky (priplatky) produktu nebo skupiny ID.</summary>
+    Public Shared Sub ChainedItemsClear(ByVal ID As Integer)
+        Dim cm As New SqlCommand("DELETE FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>Prida k produktu nebo skupine ID vazanou polozku IDVazany s cenou, mnozstvim a statem prijemce (-1 libovolny).</summary>
+    Public Shared Sub ChainedItemsAdd(ByVal ID As Integer, ByVal IDVazany As Integer, ByVal Typ As ChainedItemType, ByVal Cena As Double, ByVal Mnozstvi As Double, ByVal IDStat As Integer)
+        Dim cm As New SqlCommand("INSERT INTO SKLAD_Produkty_VazaneProdukty (ID_Typ, ID_Produkt, ID_Produkt_Vazany, Cena, Mnozstvi, ID_StatPrijemce) VALUES (@Typ, @ID, @IDVazany, @Cena, @Mnozstvi, @Stat)", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Typ", CInt(Typ))
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@IDVazany", IDVazany)
+            cm.Parameters.AddWithValue("@Cena", Cena)
+            cm.Parameters.AddWithValue("@Mnozstvi", Mnozstvi)
+            cm.Parameters.AddWithValue("@Stat", IDStat)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>Karty produktu skupiny IDSkupina (SKLAD_Produkty.ID_Parent); BezArchivu vynecha archivovane.</summary>
+    Public Shared Function GetListProducts(ByVal IDSkupina As Integer, ByVal BezArchivu As Boolean) As List(Of Integer)
+        Dim l As New List(Of Integer)
+        Dim cm As New SqlCommand("SELECT ID FROM SKLAD_Produkty WHERE ID_Parent=@ID AND (@Bez=0 OR isnull(Archivace,0)=0) ORDER BY ID", Database.Connection)
+        cm.Parameters.AddWithValue("@ID", IDSkupina)
+        cm.Parameters.AddWithValue("@Bez", If(BezArchivu, 1, 0))
+        Dim rd As SqlDataReader = cm.ExecuteReader
+        Try
+            While rd.Read
+                l.Add(CInt(rd(0)))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Return l
+    End Function
 End Class
 End Namespace

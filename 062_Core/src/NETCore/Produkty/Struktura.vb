@@ -6,10 +6,10 @@ Namespace NETCore.Produkty
 Public Class Struktura
     Inherits Core.[Shared].NETCore.Produkty.Struktura
 
-    ''' <summary>Nazev sortimentu (SKLAD_CIS_ProduktoveSkupiny.Nazev); "" kdyz neni.</summary>
-    Public Shared ReadOnly Property NazevSortimentu(ByVal IDSortiment As Integer) As String
+    ''' <summary>Nazev sortimentu (SKLAD_CIS_Sortimenty.Nazev); "" kdyz neni.</summary>
+    Public Shared Property NazevSortimentu(ByVal IDSortiment As Integer) As String
         Get
-            Dim cm As New SqlCommand("SELECT Nazev FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", Database.Connection)
+            Dim cm As New SqlCommand("SELECT Nazev FROM SKLAD_CIS_Sortimenty WHERE ID=@ID", Database.Connection)
             Try
                 cm.Parameters.AddWithValue("@ID", IDSortiment)
                 Return Trim(cm.ExecuteScalar & "")
@@ -17,6 +17,9 @@ Public Class Struktura
                 Database.Close(cm)
             End Try
         End Get
+        Set(value As String)
+            Prikaz("UPDATE SKLAD_CIS_Sortimenty SET Nazev=@Nazev WHERE ID=@ID", IDSortiment, -1, value)
+        End Set
     End Property
 
     ''' <summary>
@@ -62,6 +65,142 @@ Public Class Struktura
         Finally
             Database.Close(cm)
         End Try
+    End Function
+
+    ''' <summary>Provede prikaz s parametry @ID, @Cil a @Nazev; vraci prvni hodnotu vysledku.</summary>
+    Private Shared Function Prikaz(ByVal SQL As String, ByVal ID As Integer, ByVal Cil As Integer, Optional ByVal Nazev As String = "") As Object
+        Dim cm As New SqlCommand(SQL, Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@Cil", Cil)
+            cm.Parameters.AddWithValue("@Nazev", Trim(Nazev & ""))
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Skupina (uroven 1) nad podskupinou IDPodskupina; -1 kdyz neni. Zapis podskupinu prevesi.</summary>
+    Public Shared Property IDSkupina(ByVal IDPodskupina As Integer) As Integer
+        Get
+            Dim o As Object = Prikaz("SELECT ID_Parent FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID AND ID_Level=2", IDPodskupina, -1)
+            Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+        End Get
+        Set(value As Integer)
+            Prikaz("UPDATE SKLAD_CIS_ProduktoveSkupiny SET ID_Parent=@Cil WHERE ID=@ID AND ID_Level=2; " &
+                   "UPDATE SKLAD_Produkty SET ID_Skupina=@Cil WHERE ID_Level=1 AND ID_Podskupina=@ID", IDPodskupina, value)
+        End Set
+    End Property
+
+    ''' <summary>Podskupina (uroven 2) sortimentu IDSortiment; -1 kdyz neni. Zapis sortiment prevesi.</summary>
+    Public Shared Property IDPodskupina(ByVal IDSortiment As Integer) As Integer
+        Get
+            Dim o As Object = Prikaz("SELECT ID_Skupina FROM SKLAD_CIS_Sortimenty WHERE ID=@ID", IDSortiment, -1)
+            Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+        End Get
+        Set(value As Integer)
+            Prikaz("UPDATE SKLAD_CIS_Sortimenty SET ID_Skupina=@Cil WHERE ID=@ID; " &
+                   "UPDATE SKLAD_Produkty SET ID_Podskupina=@Cil, ID_Skupina=(SELECT ID_Parent FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@Cil) WHERE ID_Level=1 AND ID_Sortiment=@ID", IDSortiment, value)
+        End Set
+    End Property
+
+    ''' <summary>Prida skupinu (uroven 1) Nazev, nebo vrati tu, ktera se tak uz jmenuje; IDManager nad 0 je jeji spravce.</summary>
+    Public Shared Function AddSkupina(ByVal Nazev As String, ByVal IDManager As Integer) As Integer
+        Dim ID As Integer = Najit("SELECT ID FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID_Level=1 AND Nazev=@Nazev", "INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, Nazev) VALUES (1, @Nazev)", Nazev, 0)
+        If IDManager > 0 Then Prikaz("UPDATE SKLAD_CIS_ProduktoveSkupiny SET ID_Manager=@Cil WHERE ID=@ID", ID, IDManager)
+        Return ID
+    End Function
+
+    ''' <summary>Prida podskupinu Nazev skupiny IDSkupina, nebo vrati tu, ktera se tak uz jmenuje.</summary>
+    Public Shared Function AddPodskupina(ByVal Nazev As String, ByVal IDSkupina As Integer, ByVal IDManager As Integer) As Integer
+        Dim ID As Integer = Najit("SELECT ID FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID_Level=2 AND ID_Parent=@ID AND Nazev=@Nazev", "INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev) VALUES (2, @ID, @Nazev)", Nazev, IDSkupina)
+        If IDManager > 0 Then Prikaz("UPDATE SKLAD_CIS_ProduktoveSkupiny SET ID_Manager=@Cil WHERE ID=@ID", ID, IDManager)
+        Return ID
+    End Function
+
+    ''' <summary>Prida sortiment Nazev podskupiny IDPodskupina, nebo vrati ten, ktery se tak uz jmenuje.</summary>
+    Public Shared Function AddSortiment(ByVal Nazev As String, ByVal IDPodskupina As Integer, ByVal IDManager As Integer) As Integer
+        Return Najit("SELECT ID FROM SKLAD_CIS_Sortimenty WHERE ID_Skupina=@ID AND Nazev=@Nazev", "INSERT INTO SKLAD_CIS_Sortimenty (ID_Skupina, Nazev) VALUES (@ID, @Nazev)", Nazev, IDPodskupina)
+    End Function
+
+    ''' <summary>Odstrani sortiment; karty skupin a nazvy v nem zustanou bez sortimentu.</summary>
+    Public Shared Sub OdstranitSortiment(ByVal IDSortiment As Integer)
+        Prikaz("UPDATE SKLAD_Produkty SET ID_Sortiment=NULL WHERE ID_Level=1 AND ID_Sortiment=@ID; " &
+               "UPDATE SKLAD_CIS_Nazvy SET ID_Sortiment=NULL WHERE ID_Sortiment=@ID; DELETE FROM SKLAD_CIS_Sortimenty WHERE ID=@ID", IDSortiment, -1)
+    End Sub
+
+    ''' <summary>ID radku, ktere vrati SQL s parametrem @ID.</summary>
+    Private Shared Function Seznam(ByVal SQL As String, ByVal ID As Integer) As List(Of Integer)
+        Dim l As New List(Of Integer)
+        Dim cm As New SqlCommand(SQL, Database.Connection)
+        cm.Parameters.AddWithValue("@ID", ID)
+        Dim rd As SqlDataReader = cm.ExecuteReader
+        Try
+            While rd.Read
+                l.Add(CInt(rd(0)))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Return l
+    End Function
+
+    ''' <summary>Odstrani podskupinu s jejimi sortimenty.</summary>
+    Public Shared Sub OdstranitPodskupinu(ByVal IDPodskupina As Integer)
+        For Each s In Seznam("SELECT ID FROM SKLAD_CIS_Sortimenty WHERE ID_Skupina=@ID", IDPodskupina)
+            OdstranitSortiment(s)
+        Next
+        Prikaz("UPDATE SKLAD_Produkty SET ID_Podskupina=NULL WHERE ID_Level=1 AND ID_Podskupina=@ID; DELETE FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID AND ID_Level=2", IDPodskupina, -1)
+    End Sub
+
+    ''' <summary>Odstrani skupinu s jejimi podskupinami a sortimenty.</summary>
+    Public Shared Sub OdstranitSkupinu(ByVal IDSkupina As Integer)
+        For Each p In Seznam("SELECT ID FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID_Parent=@ID AND ID_Level=2", IDSkupina)
+            OdstranitPodskupinu(p)
+        Next
+        Prikaz("UPDATE SKLAD_Produkty SET ID_Skupina=NULL WHERE ID_Level=1 AND ID_Skupina=@ID; DELETE FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID AND ID_Level=1", IDSkupina, -1)
+    End Sub
+
+    ''' <summary>
+    ''' Slouci uroven ID do urovne IDCil stejneho stupne: jeji podurovne, nazvy a karty skupin prejdou
+    ''' do IDCil a ID se odstrani. IDCil pod 1 necha cil vybrat ze seznamu. Vraci True, kdyz se sloucilo.
+    ''' </summary>
+    Public Shared Function MergeStructure(ByVal ID As Integer, ByVal IDCil As Integer, ByVal Uroven As Enums.UrovenSkladu) As Boolean
+        Dim SQL As String
+        Select Case Uroven
+            Case Enums.UrovenSkladu.Skupina : SQL = "SELECT ID, Nazev FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID_Level=1 AND ID<>@ID ORDER BY Nazev"
+            Case Enums.UrovenSkladu.Podskupina : SQL = "SELECT ID, Nazev FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID_Level=2 AND ID<>@ID ORDER BY Nazev"
+            Case Enums.UrovenSkladu.Sortiment : SQL = "SELECT ID, Nazev FROM SKLAD_CIS_Sortimenty WHERE ID<>@ID ORDER BY Nazev"
+            Case Else : Return False
+        End Select
+        If IDCil < 1 Then
+            Dim Tbl As New DataTable
+            Using da As New SqlDataAdapter(SQL, Database.Connection)
+                da.SelectCommand.Parameters.AddWithValue("@ID", ID)
+                da.Fill(Tbl)
+            End Using
+            Using f As New Form With {.Text = "Sloučit do", .Width = 320, .Height = 110, .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent}
+                Dim cbo As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .DataSource = Tbl, .DisplayMember = "Nazev", .ValueMember = "ID", .Left = 8, .Top = 8, .Width = 290}
+                Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Left = 222, .Top = 38}
+                f.Controls.AddRange({cbo, ok})
+                f.AcceptButton = ok
+                If f.ShowDialog <> DialogResult.OK OrElse cbo.SelectedValue Is Nothing Then Return False
+                IDCil = CInt(cbo.SelectedValue)
+            End Using
+        End If
+        Select Case Uroven
+            Case Enums.UrovenSkladu.Skupina
+                Prikaz("UPDATE SKLAD_CIS_ProduktoveSkupiny SET ID_Parent=@Cil WHERE ID_Level=2 AND ID_Parent=@ID; UPDATE SKLAD_Produkty SET ID_Skupina=@Cil WHERE ID_Level=1 AND ID_Skupina=@ID; " &
+                       "DELETE FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", ID, IDCil)
+            Case Enums.UrovenSkladu.Podskupina
+                Prikaz("UPDATE SKLAD_CIS_Sortimenty SET ID_Skupina=@Cil WHERE ID_Skupina=@ID; " &
+                       "UPDATE SKLAD_Produkty SET ID_Podskupina=@Cil, ID_Skupina=(SELECT ID_Parent FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@Cil) WHERE ID_Level=1 AND ID_Podskupina=@ID; " &
+                       "DELETE FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", ID, IDCil)
+            Case Else
+                Prikaz("UPDATE SKLAD_CIS_Nazvy SET ID_Sortiment=@Cil WHERE ID_Sortiment=@ID; UPDATE SKLAD_Produkty SET ID_Sortiment=@Cil WHERE ID_Level=1 AND ID_Sortiment=@ID; " &
+                       "DELETE FROM SKLAD_CIS_Sortimenty WHERE ID=@ID", ID, IDCil)
+        End Select
+        Return True
     End Function
 End Class
 End Namespace

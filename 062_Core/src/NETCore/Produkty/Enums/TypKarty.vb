@@ -7,5 +7,8 @@ Public Enum TypKarty
     _unknown = -1
     Produkt = 1
     Vyrobci_skupiny = 7
+    ''' <summary>Karty zbozi ve strukture skladu (klic uzlu "1_L0"); ostatni (nezbozove) karty.</summary>
+    Zbozi = 1
+    OstatniKarty = 2
 End Enum
 End Namespace

@@ -1,0 +1,36 @@
+Namespace NETCore.Produkty
+''' <summary>
+''' Karty sluzeb (SKLAD_Produkty s Je_Sluzba=1, nazev v Nazev_2); merna jednotka je
+''' v Core.Shared.NETCore.Produkty.Sluzba (038).
+''' </summary>
+Public Class Sluzba
+    Inherits Core.[Shared].NETCore.Produkty.Sluzba
+
+    ''' <summary>ID karty sluzby s kodem Kod (krome BezIDSluzby), nebo -1.</summary>
+    Public Shared Function GetID(ByVal Kod As String, ByVal BezIDSluzby As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE isnull(Je_Sluzba,0)=1 AND Kod_Zbozi=@Kod AND ID<>@Bez ORDER BY ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Kod", Trim(Kod & ""))
+            cm.Parameters.AddWithValue("@Bez", BezIDSluzby)
+            Dim o As Object = cm.ExecuteScalar
+            If o Is Nothing OrElse IsDBNull(o) Then Return -1
+            Return CInt(o)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Zalozi kartu sluzby s kodem, nazvem a popisem; vraci jeji ID.</summary>
+    Public Shared Function Create(ByVal Kod As String, ByVal Nazev As String, ByVal Popis As String) As Integer
+        Dim cm As New SqlCommand("INSERT INTO SKLAD_Produkty (Kod_Zbozi, Nazev_2, Popis, Je_Sluzba, ID_Level) VALUES (@Kod, @Nazev, @Popis, 1, 1); SELECT SCOPE_IDENTITY()", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Kod", Trim(Kod & ""))
+            cm.Parameters.AddWithValue("@Nazev", Trim(Nazev & ""))
+            cm.Parameters.AddWithValue("@Popis", Popis & "")
+            Return CInt(cm.ExecuteScalar)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+End Class
+End Namespace

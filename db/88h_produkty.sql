@@ -1,0 +1,20 @@
+-- 022 Produkty: what its product list (ctlProdukty), the warehouse-structure tree (ctlStruktura)
+-- and the imports of replacements (Import_Zameny) and linked products (Import_VazaneProdukty) read
+-- and write.
+-- A group's "new" mark (the tree's filter "only new").
+ALTER TABLE SKLAD_Produkty ADD IsNew int NULL
+GO
+-- The managers of a structure level (the tree's "only mine").
+ALTER TABLE SKLAD_CIS_ProduktoveSkupiny ADD ID_Manager int NULL, ID_Manager2 int NULL, ID_Manager3 int NULL
+GO
+-- Rows of the replacements import: the replacement group and its brand, and the note.
+ALTER TABLE IMPORT_DiffDatabase ADD Skupina2 nvarchar(255) NULL, Vyrobce2 nvarchar(255) NULL, Poznamka nvarchar(max) NULL
+GO
+-- Replacements (substitutes) of product groups: ID_Nahrada may replace ID_Produkt.
+CREATE TABLE SKLAD_Produkty_Nahrady (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Produkt int NULL,
+    ID_Nahrada int NULL,
+    Poznamka nvarchar(max) NULL
+)
+GO
