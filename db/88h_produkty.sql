@@ -1,6 +1,6 @@
 -- 022 Produkty: what its product list (ctlProdukty), the warehouse-structure tree (ctlStruktura)
 -- and the imports of replacements (Import_Zameny) and linked products (Import_VazaneProdukty) read
--- and write.
+-- and write, and the import of groups (Import_Skupiny_Aktualizace).
 -- A group's "new" mark (the tree's filter "only new").
 ALTER TABLE SKLAD_Produkty ADD IsNew int NULL
 GO
@@ -17,4 +17,7 @@ CREATE TABLE SKLAD_Produkty_Nahrady (
     ID_Nahrada int NULL,
     Poznamka nvarchar(max) NULL
 )
+GO
+-- A group's catalogue number and bar code (the import of groups, ImportSkupinProduktu).
+ALTER TABLE SKLAD_Produkty ADD TecDoc_Kod nvarchar(100) NULL, CarovyKod nvarchar(100) NULL
 GO

@@ -6,8 +6,8 @@ Imports Core.Login.Enums
 ''' product groups from a file (tool tools_Archivace), both ways, the import of the groups'
 ''' identifiers (Import_Identif), the correction of their codes and brands (ImportOprava) and the
 ''' import of the warehouse structure (ImportStrukturaSkladu), the product list by the warehouse
-''' structure (SKLAD_SEZNAM_PODCISEL) and the imports of replacements (ImportNahrad) and of linked
-''' surcharges (ImportVazanychKaret).
+''' structure (SKLAD_SEZNAM_PODCISEL) and the imports of groups (ImportSkupinProduktu), of
+''' replacements (ImportNahrad) and of linked surcharges (ImportVazanychKaret).
 ''' </summary>
 <Collection("Start")>
 Public Class ProduktyTests
@@ -154,5 +154,19 @@ Public Class ProduktyTests
         Assert.Equal(12.0, CDbl(Value("SELECT Cena_Prodejni FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND isnull(ID_Area,-1)=-1 AND ID_Produkt=" & S)))
         Assert.Equal(S & "|12|1", CStr(Value("SELECT CAST(ID_Produkt_Vazany AS varchar) + '|' + CAST(Cena AS varchar) + '|' + CAST(Mnozstvi AS varchar) FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt=" & A)))
         Assert.Equal(1, CInt(Value("SELECT COUNT(*) FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt_Vazany=" & S)))
+    End Sub
+
+    <Fact>
+    Public Sub ImportSkupinProduktu_NewGroupMadeInStructureAndExistingUpdated()
+        Dim B = Skupina("T022B", 0)
+        Value("UPDATE SKLAD_Produkty SET Nazev_2='Old' WHERE ID=" & B)
+        ' The first row's group is new; the second's exists: its additional name is merged.
+        Importovat(New IxleZa.Produkty.Import_Skupiny_Aktualizace, "Cislo;Znacka;IDV;TecDoc;Nazev;Sort;Pod;Sk;Nazev2;EAN;Pozn" & vbCrLf &
+                   "T022A;TB022;5;T022-A 1;T022 Nazev;T022 Sort;T022 Pod;T022 Sk;N2;EAN1;P1" & vbCrLf & "T022B;TB022;5;T022B;T022 Nazev;T022 Sort;T022 Pod;T022 Sk;New;EAN2;P2" & vbCrLf,
+                   {"cbo_CisloSkupiny:Cislo", "cbo_Vyrobce:Znacka", "cbo_IDVyrobce:IDV", "cbo_CisloTecDoc:TecDoc", "cbo_Nazev:Nazev", "cbo_Sortiment:Sort", "cbo_ProduktovaPodskupina:Pod",
+                    "cbo_ProduktovaSkupina:Sk", "cbo_Nazev2:Nazev2", "cbo_CarovyKod:EAN", "cbo_Poznamka:Pozn"})
+        Assert.Equal("N2|T022A1|EAN1|P1|5|T022 Sk", CStr(Value("SELECT P.Nazev_2 + '|' + P.TecDoc_Kod_Pair + '|' + P.CarovyKod + '|' + P.Popis + '|' + CAST(P.TecDoc_BrandID AS varchar) + '|' + S.Nazev " &
+                                                              "FROM SKLAD_Produkty P JOIN SKLAD_CIS_ProduktoveSkupiny S ON S.ID=P.ID_Skupina WHERE P.Kod_Zbozi='T022A' AND P.TecDoc_BrandName='TB022'")))
+        Assert.Equal("Old New|EAN2", CStr(Value("SELECT Nazev_2 + '|' + CarovyKod FROM SKLAD_Produkty WHERE ID=" & B)))
     End Sub
 End Class

@@ -208,5 +208,80 @@ Public Class Skupina
             NETCore.Database.Close(Cmd)
         End Try
     End Sub
+    ''' <summary>Zapise karte skupiny nazev IDNazev a jeho zarazeni ve strukture skladu (sortiment, podskupina, skupina).</summary>
+    Private Shared Sub ZaraditNazev(ByVal IDSkupina As Integer, ByVal IDNazev As Integer)
+        Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET ID_Nazev=@Nazev, ID_Sortiment=(SELECT ID_Sortiment FROM SKLAD_CIS_Nazvy WHERE ID=@Nazev), " &
+                                 "ID_Podskupina=(SELECT S.ID_Skupina FROM SKLAD_CIS_Nazvy N JOIN SKLAD_CIS_Sortimenty S ON S.ID=N.ID_Sortiment WHERE N.ID=@Nazev), " &
+                                 "ID_Skupina=(SELECT P.ID_Parent FROM SKLAD_CIS_Nazvy N JOIN SKLAD_CIS_Sortimenty S ON S.ID=N.ID_Sortiment JOIN SKLAD_CIS_ProduktoveSkupiny P ON P.ID=S.ID_Skupina WHERE N.ID=@Nazev) " &
+                                 "WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Nazev", IDNazev)
+            cm.Parameters.AddWithValue("@ID", IDSkupina)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Zalozi kartu skupiny s kodem a znackou, nazvem IDNazev (s jeho zarazenim ve strukture, pod 1
+    ''' bez nazvu), dodatecnym nazvem, cislem a ID vyrobce TecDoc, carovym kodem a poznamkou; JakoNova
+    ''' ji oznaci jako novinku. IDSession je relace importu, ktery ji zaklada. Vraci ID karty.
+    ''' </summary>
+    Public Shared Function Create(ByVal Kod As String, ByVal IDNazev As Integer, ByVal Nazev2 As String, ByVal CisloTecDoc As String, ByVal Znacka As String, ByVal IDVyrobce As Integer,
+                                  ByVal CarovyKod As String, ByVal Poznamka As String, ByVal IDSession As Integer, ByVal JakoNova As Boolean) As Integer
+        Dim cm As New SqlCommand("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, TecDoc_BrandName, Nazev_2, TecDoc_Kod, TecDoc_Kod_Pair, TecDoc_BrandID, CarovyKod, Popis, IsNew, DatumVzniku, Archivace) " &
+                                 "VALUES (1, @Kod, @Znacka, @Nazev2, @TecDoc, replace(replace(replace(replace(replace(@TecDoc,' ',''),'/',''),'-',''),'.',''),',',''), @IDVyrobce, @EAN, @Popis, @Nova, getdate(), 0); SELECT SCOPE_IDENTITY()", Database.Connection)
+        Dim ID As Integer
+        Try
+            cm.Parameters.AddWithValue("@Kod", Trim(Kod & ""))
+            cm.Parameters.AddWithValue("@Znacka", Trim(Znacka & ""))
+            cm.Parameters.AddWithValue("@Nazev2", Nazev2 & "")
+            cm.Parameters.AddWithValue("@TecDoc", CisloTecDoc & "")
+            cm.Parameters.AddWithValue("@IDVyrobce", IDVyrobce)
+            cm.Parameters.AddWithValue("@EAN", CarovyKod & "")
+            cm.Parameters.AddWithValue("@Popis", Poznamka & "")
+            cm.Parameters.AddWithValue("@Nova", If(JakoNova, 1, 0))
+            ID = CInt(cm.ExecuteScalar)
+        Finally
+            Database.Close(cm)
+        End Try
+        If IDNazev > 0 Then ZaraditNazev(ID, IDNazev)
+        Return ID
+    End Function
+
+    ''' <summary>
+    ''' Prepise udaje karty skupiny, u kterych je Update*: nazev (IDNazev se zarazenim; karte, ktera
+    ''' uz nazev ma, jen s PrepsatSchvalene), dodatecny nazev (Sloucit ho pripoji k dosavadnimu, kdyz
+    ''' v nem jeste neni), cislo TecDoc, carovy kod, poznamku a ID vyrobce.
+    ''' </summary>
+    Public Shared Sub Update(ByVal IDSkupina As Integer, ByVal IDNazev As Integer, ByVal UpdateNazev As Boolean, ByVal PrepsatSchvalene As Boolean, ByVal Nazev2 As String, ByVal UpdateNazev2 As Boolean,
+                             ByVal Sloucit As Boolean, ByVal CisloTecDoc As String, ByVal UpdateCisloTecDoc As Boolean, ByVal CarovyKod As String, ByVal UpdateCarovyKod As Boolean,
+                             ByVal Poznamka As String, ByVal UpdatePoznamka As Boolean, ByVal IDVyrobce As Integer, ByVal UpdateIDVyrobce As Boolean)
+        If UpdateNazev AndAlso IDNazev > 0 AndAlso (PrepsatSchvalene OrElse Skupina.IDNazev(IDSkupina) < 1) Then ZaraditNazev(IDSkupina, IDNazev)
+        Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET " &
+                                 "Nazev_2=CASE WHEN @U2=0 THEN Nazev_2 WHEN @Sloucit=1 AND isnull(Nazev_2,'')<>'' AND Nazev_2 NOT LIKE '%' + @Nazev2 + '%' THEN Nazev_2 + ' ' + @Nazev2 WHEN @Sloucit=1 AND isnull(Nazev_2,'')<>'' THEN Nazev_2 ELSE @Nazev2 END, " &
+                                 "TecDoc_Kod=CASE WHEN @UT=1 THEN @TecDoc ELSE TecDoc_Kod END, " &
+                                 "TecDoc_Kod_Pair=CASE WHEN @UT=1 THEN replace(replace(replace(replace(replace(@TecDoc,' ',''),'/',''),'-',''),'.',''),',','') ELSE TecDoc_Kod_Pair END, " &
+                                 "CarovyKod=CASE WHEN @UE=1 THEN @EAN ELSE CarovyKod END, Popis=CASE WHEN @UP=1 THEN @Popis ELSE Popis END, " &
+                                 "TecDoc_BrandID=CASE WHEN @UV=1 THEN @IDVyrobce ELSE TecDoc_BrandID END WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDSkupina)
+            cm.Parameters.AddWithValue("@U2", If(UpdateNazev2, 1, 0))
+            cm.Parameters.AddWithValue("@Sloucit", If(Sloucit, 1, 0))
+            cm.Parameters.AddWithValue("@Nazev2", Nazev2 & "")
+            cm.Parameters.AddWithValue("@UT", If(UpdateCisloTecDoc, 1, 0))
+            cm.Parameters.AddWithValue("@TecDoc", CisloTecDoc & "")
+            cm.Parameters.AddWithValue("@UE", If(UpdateCarovyKod, 1, 0))
+            cm.Parameters.AddWithValue("@EAN", CarovyKod & "")
+            cm.Parameters.AddWithValue("@UP", If(UpdatePoznamka, 1, 0))
+            cm.Parameters.AddWithValue("@Popis", Poznamka & "")
+            cm.Parameters.AddWithValue("@UV", If(UpdateIDVyrobce, 1, 0))
+            cm.Parameters.AddWithValue("@IDVyrobce", IDVyrobce)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
 End Class
 End Namespace

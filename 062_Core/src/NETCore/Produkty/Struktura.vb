@@ -25,20 +25,18 @@ Public Class Struktura
     ''' <summary>
     ''' Zaradi nazev do struktury skladu: skupinu (uroven 1), jeji podskupinu (uroven 2,
     ''' SKLAD_CIS_ProduktoveSkupiny), sortiment podskupiny (SKLAD_CIS_Sortimenty) a nazev
-    ''' (SKLAD_CIS_Nazvy) najde podle textu, chybejici prida. IDNazev nad 0 zaradi tento nazev
-    ''' misto hledani podle textu. Vraci ID posledni zadane urovne, 0 kdyz neni zadana skupina.
+    ''' (SKLAD_CIS_Nazvy) najde podle textu, chybejici prida. IDSession je relace importu, ktery
+    ''' strukturu zaklada (-1 zadny). Vraci ID posledni zadane urovne, 0 kdyz neni zadana skupina.
     ''' </summary>
-    Public Shared Function Add(ByVal Skupina As String, ByVal Podskupina As String, ByVal Sortiment As String, ByVal Nazev As String, ByVal IDNazev As Integer) As Integer
+    Public Shared Function Add(ByVal Skupina As String, ByVal Podskupina As String, ByVal Sortiment As String, ByVal Nazev As String, ByVal IDSession As Integer) As Integer
         If Trim(Skupina & "") = "" Then Return 0
         Dim ID As Integer = Najit("SELECT ID FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID_Level=1 AND Nazev=@Nazev", "INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, Nazev) VALUES (1, @Nazev)", Skupina, 0)
         If Trim(Podskupina & "") = "" Then Return ID
         ID = Najit("SELECT ID FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID_Level=2 AND ID_Parent=@ID AND Nazev=@Nazev", "INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev) VALUES (2, @ID, @Nazev)", Podskupina, ID)
         If Trim(Sortiment & "") = "" Then Return ID
         ID = Najit("SELECT ID FROM SKLAD_CIS_Sortimenty WHERE ID_Skupina=@ID AND Nazev=@Nazev", "INSERT INTO SKLAD_CIS_Sortimenty (ID_Skupina, Nazev) VALUES (@ID, @Nazev)", Sortiment, ID)
-        If IDNazev < 1 Then
-            If Trim(Nazev & "") = "" Then Return ID
-            IDNazev = Najit("SELECT ID FROM SKLAD_CIS_Nazvy WHERE Nazev=@Nazev", "INSERT INTO SKLAD_CIS_Nazvy (Nazev) VALUES (@Nazev)", Nazev, ID)
-        End If
+        If Trim(Nazev & "") = "" Then Return ID
+        Dim IDNazev As Integer = Najit("SELECT ID FROM SKLAD_CIS_Nazvy WHERE Nazev=@Nazev", "INSERT INTO SKLAD_CIS_Nazvy (Nazev) VALUES (@Nazev)", Nazev, ID)
         Dim cm As New SqlCommand("UPDATE SKLAD_CIS_Nazvy SET ID_Sortiment=@ID WHERE ID=@IDNazev", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", ID)

@@ -32,5 +32,16 @@ Public Class UI
             NETCore.Database.Close(Cmd)
         End Try
     End Sub
+    ''' <summary>ID vyrobce v katalogu TecDoc (TECDOC_Brands.TecDoc_ID) podle jeho nazvu; 0 kdyz neni.</summary>
+    Public Shared Function GetBrandID(ByVal Nazev As String) As Integer
+        Dim Cmd As New SqlCommand("SELECT TOP 1 TecDoc_ID FROM TECDOC_Brands WHERE Name=@Nazev ORDER BY ID", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@Nazev", Trim(Nazev & ""))
+            Dim o As Object = Cmd.ExecuteScalar
+            Return If(o Is Nothing OrElse IsDBNull(o), 0, CInt(o))
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
 End Class
 End Namespace
