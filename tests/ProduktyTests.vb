@@ -6,8 +6,9 @@ Imports Core.Login.Enums
 ''' product groups from a file (tool tools_Archivace), both ways, the import of the groups'
 ''' identifiers (Import_Identif), the correction of their codes and brands (ImportOprava) and the
 ''' import of the warehouse structure (ImportStrukturaSkladu), the product list by the warehouse
-''' structure (SKLAD_SEZNAM_PODCISEL) and the imports of groups (ImportSkupinProduktu), of
-''' replacements (ImportNahrad) and of linked surcharges (ImportVazanychKaret).
+''' structure (SKLAD_SEZNAM_PODCISEL), the group list (SKLAD_SEZNAM_CISEL) and the imports of
+''' groups (ImportSkupinProduktu), of replacements (ImportNahrad) and of linked surcharges
+''' (ImportVazanychKaret).
 ''' </summary>
 <Collection("Start")>
 Public Class ProduktyTests
@@ -168,5 +169,25 @@ Public Class ProduktyTests
         Assert.Equal("N2|T022A1|EAN1|P1|5|T022 Sk", CStr(Value("SELECT P.Nazev_2 + '|' + P.TecDoc_Kod_Pair + '|' + P.CarovyKod + '|' + P.Popis + '|' + CAST(P.TecDoc_BrandID AS varchar) + '|' + S.Nazev " &
                                                               "FROM SKLAD_Produkty P JOIN SKLAD_CIS_ProduktoveSkupiny S ON S.ID=P.ID_Skupina WHERE P.Kod_Zbozi='T022A' AND P.TecDoc_BrandName='TB022'")))
         Assert.Equal("Old New|EAN2", CStr(Value("SELECT Nazev_2 + '|' + CarovyKod FROM SKLAD_Produkty WHERE ID=" & B)))
+    End Sub
+
+    <Fact>
+    Public Sub SkladSeznamCisel_GroupsByStructureUnassignedAndOtherCards()
+        Dim Sk = CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, Nazev) VALUES (1, 'T022 Sk'); SELECT SCOPE_IDENTITY()"))
+        Dim A = Skupina("T022A", 0), B = Skupina("T022B", 0)
+        Value("UPDATE SKLAD_Produkty SET ID_Level=1, ID_Skupina=" & Sk & " WHERE ID=" & A)
+        Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, Je_Sluzba) VALUES ('T022S', 1, 1)")
+        Using F As New IxleZa.Produkty.frmList_Skupiny(False)
+            F.Show()
+            Dim Strom = Find(Of Ixleza.Controls.ITreeView)(F, "treeStructure")
+            Dim Kody = Function() F.Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Select(Function(r) CStr(r.Cells("Kod_Zbozi").Value)).Where(Function(k) k.StartsWith("T022")).ToList
+            Strom.SelectedNode = Strom.Nodes("-1_L0").Nodes(Sk & "_L1")
+            Assert.Equal({"T022A"}, Kody())
+            ' Cards of no structure group; the other (non-goods) cards are the services.
+            Strom.SelectedNode = Strom.Nodes("-1_L0").Nodes("-1_1_L0_NOGROUPS")
+            Assert.Equal({"T022B"}, Kody())
+            Strom.SelectedNode = Strom.Nodes("2_L0")
+            Assert.Equal({"T022S"}, Kody())
+        End Using
     End Sub
 End Class
