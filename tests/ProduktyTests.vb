@@ -6,9 +6,9 @@ Imports Core.Login.Enums
 ''' product groups from a file (tool tools_Archivace), both ways, the import of the groups'
 ''' identifiers (Import_Identif), the correction of their codes and brands (ImportOprava) and the
 ''' import of the warehouse structure (ImportStrukturaSkladu), the product list by the warehouse
-''' structure (SKLAD_SEZNAM_PODCISEL), the group list (SKLAD_SEZNAM_CISEL) and the imports of
-''' groups (ImportSkupinProduktu), of replacements (ImportNahrad) and of linked surcharges
-''' (ImportVazanychKaret).
+''' structure (SKLAD_SEZNAM_PODCISEL) and its tree's cut and paste, the group list
+''' (SKLAD_SEZNAM_CISEL) and the imports of groups (ImportSkupinProduktu), of replacements
+''' (ImportNahrad) and of linked surcharges (ImportVazanychKaret).
 ''' </summary>
 <Collection("Start")>
 Public Class ProduktyTests
@@ -189,5 +189,26 @@ Public Class ProduktyTests
             Strom.SelectedNode = Strom.Nodes("2_L0")
             Assert.Equal({"T022S"}, Kody())
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub SkladStrom_SubgroupCutAndPastedUnderAnotherGroupWithItsCards()
+        Dim Uroven = Function(Nazev As String, Parent As Integer) CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev) VALUES (" & If(Parent > 0, 2, 1) & ", " & Parent & ", '" & Nazev & "'); SELECT SCOPE_IDENTITY()"))
+        Dim Sk1 = Uroven("T022 Sk1", 0), Sk2 = Uroven("T022 Sk2", 0), Pod = Uroven("T022 Pod", Sk1)
+        Dim A = Skupina("T022A", 0)
+        Value("UPDATE SKLAD_Produkty SET ID_Level=1, ID_Skupina=" & Sk1 & ", ID_Podskupina=" & Pod & " WHERE ID=" & A)
+        Using F As New IxleZa.Produkty.frmList_Produkty
+            F.Show()
+            Dim Stromek = Find(Of Control)(F, "CtlStruktura1"), Koren = Find(Of Ixleza.Controls.ITreeView)(F, "treeStructure").Nodes("-1_L0")
+            Dim Lista = DirectCast(Stromek.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(Stromek), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+            Dim Nastroj = Sub(Klic As String) GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Lista, {Lista.Tools(Klic)})
+            Koren.TreeView.SelectedNode = Koren.Nodes(Sk1 & "_L1").Nodes(Pod & "_L2")
+            Nastroj("Cut")
+            Koren.TreeView.SelectedNode = Koren.Nodes(Sk2 & "_L1")
+            Nastroj("Paste")
+            Assert.NotNull(Koren.Nodes(Sk2 & "_L1").Nodes(Pod & "_L2"))
+        End Using
+        Assert.Equal(Sk2, CInt(Value("SELECT ID_Parent FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=" & Pod)))
+        Assert.Equal(Sk2, CInt(Value("SELECT ID_Skupina FROM SKLAD_Produkty WHERE ID=" & A)))
     End Sub
 End Class
