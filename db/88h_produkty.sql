@@ -21,3 +21,7 @@ GO
 -- A group's catalogue number and bar code (the import of groups, ImportSkupinProduktu).
 ALTER TABLE SKLAD_Produkty ADD TecDoc_Kod nvarchar(100) NULL, CarovyKod nvarchar(100) NULL
 GO
+-- Rows of the import of groups (Import_Skupiny): the row's further values (name, assortment,
+-- subgroup, group, additional name, note), the ID it brings (the catalogue brand) and "new".
+ALTER TABLE IMPORT_DiffDatabase ADD Info1 nvarchar(255) NULL, Info2 nvarchar(255) NULL, Info3 nvarchar(255) NULL, Info4 nvarchar(255) NULL, Info5 nvarchar(255) NULL, Info6 nvarchar(max) NULL, IDImport int NULL, Nova int NULL
+GO

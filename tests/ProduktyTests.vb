@@ -7,8 +7,8 @@ Imports Core.Login.Enums
 ''' identifiers (Import_Identif), the correction of their codes and brands (ImportOprava) and the
 ''' import of the warehouse structure (ImportStrukturaSkladu), the product list by the warehouse
 ''' structure (SKLAD_SEZNAM_PODCISEL) and its tree's cut and paste, the group list
-''' (SKLAD_SEZNAM_CISEL) and the imports of groups (ImportSkupinProduktu), of replacements
-''' (ImportNahrad) and of linked surcharges (ImportVazanychKaret).
+''' (SKLAD_SEZNAM_CISEL) and the imports of groups (ImportSkupinProduktu, ImportSkupiny), of
+''' replacements (ImportNahrad) and of linked surcharges (ImportVazanychKaret).
 ''' </summary>
 <Collection("Start")>
 Public Class ProduktyTests
@@ -210,5 +210,19 @@ Public Class ProduktyTests
         End Using
         Assert.Equal(Sk2, CInt(Value("SELECT ID_Parent FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=" & Pod)))
         Assert.Equal(Sk2, CInt(Value("SELECT ID_Skupina FROM SKLAD_Produkty WHERE ID=" & A)))
+    End Sub
+
+    <Fact>
+    Public Sub ImportSkupiny_NewGroupsMadeExistingUpdatedInStructure()
+        Dim B = Skupina("T022B", 0)
+        Value("UPDATE SKLAD_Produkty SET Nazev_2='Old' WHERE ID=" & B)
+        ' The first row's group is new (its number without spaces); the second's exists and is updated.
+        Importovat(New IxleZa.Produkty.Import_Skupiny, "Cislo;Znacka;TecDoc;Nazev;Sort;Pod;Sk;Nazev2;Pozn" & vbCrLf &
+                   "T022 A;TB022;T022-A1;T022 Nazev;T022 Sort;T022 Pod;T022 Sk;N2;P1" & vbCrLf & "T022B;TB022;T022B1;T022 Nazev;T022 Sort;T022 Pod;T022 Sk;New;P2" & vbCrLf,
+                   {"cbo_CisloSkupiny:Cislo", "cbo_Vyrobce:Znacka", "cbo_CisloTecDoc:TecDoc", "cbo_Nazev:Nazev", "cbo_Sortiment:Sort", "cbo_ProduktPodskupina:Pod", "cbo_ProduktSkupina:Sk",
+                    "cbo_Nazev2:Nazev2", "cbo_Poznamka:Pozn"}, "optImportovatNazev", "chkImportNazev2", "chkImportPoznamka", "chkImportTecDocKod", "chkAktualizovatKartySkupin")
+        Dim Karta = Function(Kde As String) CStr(Value("SELECT P.Nazev_2 + '|' + P.TecDoc_Kod_Pair + '|' + P.Popis + '|' + S.Nazev FROM SKLAD_Produkty P JOIN SKLAD_CIS_ProduktoveSkupiny S ON S.ID=P.ID_Skupina WHERE " & Kde))
+        Assert.Equal("N2|T022A1|P1|T022 Sk", Karta("P.Kod_Zbozi='T022A' AND P.TecDoc_BrandName='TB022'"))
+        Assert.Equal("New|T022B1|P2|T022 Sk", Karta("P.ID=" & B))
     End Sub
 End Class

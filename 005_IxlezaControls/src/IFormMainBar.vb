@@ -917,6 +917,7 @@ Public Class IFormMainBar
         ' Statistiky (041): vlastni interval (editory data se nenastavuji), mesic.
         Interval = 0
         Mesic = LastMonth
+        StartCurrentMonth = CurrentMonth
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

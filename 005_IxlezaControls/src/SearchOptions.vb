@@ -69,4 +69,6 @@ Public Enum SearchOptions
     CodeAndDes = StartWith
     ' Full-like search of 039's asset list: the stored value contains the entered value.
     Fulllike = Contains
+    ' 022's import of groups: the stored value contains the entered value anywhere.
+    Anywhere = Contains
 End Enum

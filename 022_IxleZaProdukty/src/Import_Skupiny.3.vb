@@ -289,13 +289,13 @@ Partial Public Class Import_Skupiny
                 ' The difference set is rebuilt for the chosen supplier before creating product
                 ' cards and again after. The minicross and price-list steps that follow read it as
                 ' it stands after the second build.
-                Core.NETCore.Import.DifferencialDatabase.CreateDifferentialDatabase(ImportID, cboDodavatel.SelectedItem.DataValue)
+                Core.NETCore.Import.DifferencialDatabase.CreateDifferentialDatabaseByMinicross(ImportID, cboDodavatel.SelectedItem.DataValue)
 
                 SetProgress(RowsAffected, 6, "Vytváření karet produktů pro dodavatele: " & cboDodavatel.Text & "...")
                 ImportResult = Core.NETCore.Import.Produkty.CreateByImportDifferentialDatabase(ImportID, cboDodavatel.SelectedItem.DataValue, Me.chkCheckAsNew.Checked)
 
                 SetProgress(RowsAffected, 6, "Aktualizace diferenční databáze pro dodavatele: " & cboDodavatel.Text & "...")
-                Core.NETCore.Import.DifferencialDatabase.CreateDifferentialDatabase(ImportID, cboDodavatel.SelectedItem.DataValue)
+                Core.NETCore.Import.DifferencialDatabase.CreateDifferentialDatabaseByMinicross(ImportID, cboDodavatel.SelectedItem.DataValue)
                 txtResults.AppendText(Format(Now(), "dd.MM.yyyy HH:mm:ss") & " : Vytvoření karet produktů : " & IIf(ImportResult.OK = True, "...OK (" & ImportResult.RowsAffected & " záznamů)", "Chyba: " & ImportResult.ErrText) & vbCrLf)
                 Application.DoEvents()
                 txtResults.AppendText("---------------------------------------------------------------------" & vbCrLf)

@@ -525,6 +525,18 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Property NullText As String = ""
         Public Property SortStyle As ValueListSortStyle
         Public Property AutoCompleteMode2 As Integer
+        Private _autoComplete As Infragistics.Win.AutoCompleteMode
+        ''' <summary>The combo's auto completion; a mode Windows Forms has no like of leaves it off.</summary>
+        Public Shadows Property AutoCompleteMode As Infragistics.Win.AutoCompleteMode
+            Get
+                Return _autoComplete
+            End Get
+            Set(value As Infragistics.Win.AutoCompleteMode)
+                _autoComplete = value
+                Dim v As Integer = CInt(value)
+                MyBase.AutoCompleteMode = If(v >= 0 AndAlso v <= 3, CType(v, System.Windows.Forms.AutoCompleteMode), System.Windows.Forms.AutoCompleteMode.None)
+            End Set
+        End Property
         Public Property UseAppStyling As Boolean = True
         Public Property UseOsThemes As DefaultableBoolean
         Public Property UseFlatMode As DefaultableBoolean

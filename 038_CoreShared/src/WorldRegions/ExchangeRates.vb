@@ -48,6 +48,8 @@ Public Class ExchangeRates
         ' The contracts' items (048): a contract's document and its foreign-currency payments.
         UkoncenyDoklad = Agreement
         Zahraniční_platby = Payment
+        ' 022's import of groups: the rate of a supplier's purchase prices for new product cards.
+        MarketingProduct_Create_import = BuyPriceCalculation
     End Enum
 
     ''' <summary>

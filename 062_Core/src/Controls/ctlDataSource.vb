@@ -120,6 +120,7 @@ Public Class ctlDataSource
             Close()
             Table = ReadFile(FileName, TableName)
             Me.File = FileName
+            DatabaseName = TableName
             iData = Table.CreateDataReader
             Dim Cols As New Microsoft.VisualBasic.Collection
             For Each c As DataColumn In Table.Columns
@@ -252,4 +253,7 @@ Public Class ctlDataSource
     End Function
 #End Region
 
+
+    ''' <summary>Tabulka (databaze) souboru, kterou vybral posledni SelectDataFile.</summary>
+    Public Property DatabaseName As String = ""
 End Class

@@ -18,6 +18,11 @@ Public Class DataExporter
         Excel = 2
         PDF = 7
         PriceListXLS = 8
+        ''' <summary>Nazvy formatu, jak je nabizi nastaveni exportu importu skupin (022).</summary>
+        XLS2003 = Excel2003
+        XLS2007 = Excel2007
+        CSV_SC = CSV_delimiter_semicolon
+        CSV_T = CSV_delimiter_tab
     End Enum
 
     ''' <summary>

@@ -10,9 +10,27 @@ Public Class DifferencialDatabase
                                       ByVal Info1 As String, ByVal Info2 As String, ByVal Info3 As String, ByVal Info4 As String, ByVal Info5 As String, ByVal Info6 As String,
                                       ByVal IDProdukt As Integer, ByVal Cena As Double, ByVal Kod As String, ByVal Overeno As Boolean, ByVal Znacka As String,
                                       ByVal Nazev As String, ByVal EAN As String, ByVal Rovnocennost As Integer, ByVal Prefix As String, ByVal MinMnozstvi As Double, ByVal Poznamka As String)
-        Dim cm As New SqlCommand("INSERT INTO IMPORT_DiffDatabase (IDSession, Skupina, Vyrobce, IDProdukt, Cena, Kod, Overeno, Znacka, Nazev, EAN, Rovnocennost, Prefix, MinMnozstvi) " &
-                                 "VALUES (@S, @Skupina, @Vyrobce, @IDProdukt, @Cena, @Kod, @Overeno, @Znacka, @Nazev, @EAN, @Rovnocennost, @Prefix, @MinMnozstvi)", Database.Connection)
+        InsertImportRow(IDSession, Skupina, Skupina2, Vyrobce, Info1, Info2, Info3, Info4, Info5, Info6, IDProdukt, Cena, Kod, Overeno, Znacka, Nazev, EAN, Rovnocennost, Prefix, MinMnozstvi, Poznamka, False)
+    End Sub
+
+    ''' <summary>
+    ''' Zapise jeden radek importu do relace IDSession; Info1 az Info6 jsou dalsi udaje radku (import
+    ''' skupin: nazev, sortiment, podskupina, skupina, dodatecny nazev, poznamka), IDProdukt se
+    ''' uchova i jako IDImport (import skupin v nem predava ID vyrobce TecDoc), Nova oznaci nove karty.
+    ''' </summary>
+    Public Shared Sub InsertImportRow(ByVal IDSession As Integer, ByVal Skupina As String, ByVal Skupina2 As String, ByVal Vyrobce As String,
+                                      ByVal Info1 As String, ByVal Info2 As String, ByVal Info3 As String, ByVal Info4 As String, ByVal Info5 As String, ByVal Info6 As String,
+                                      ByVal IDProdukt As Integer, ByVal Cena As Double, ByVal Kod As String, ByVal Overeno As Boolean, ByVal Znacka As String,
+                                      ByVal Nazev As String, ByVal EAN As String, ByVal Rovnocennost As Integer, ByVal Prefix As String, ByVal MinMnozstvi As Double, ByVal Poznamka As String, ByVal Nova As Boolean)
+        Dim cm As New SqlCommand("INSERT INTO IMPORT_DiffDatabase (IDSession, Skupina, Skupina2, Vyrobce, Info1, Info2, Info3, Info4, Info5, Info6, IDProdukt, IDImport, Cena, Kod, Overeno, Znacka, Nazev, EAN, Rovnocennost, Prefix, MinMnozstvi, Poznamka, Nova) " &
+                                 "VALUES (@S, @Skupina, @Skupina2, @Vyrobce, @Info1, @Info2, @Info3, @Info4, @Info5, @Info6, @IDProdukt, @IDProdukt, @Cena, @Kod, @Overeno, @Znacka, @Nazev, @EAN, @Rovnocennost, @Prefix, @MinMnozstvi, @Poznamka, @Nova)", Database.Connection)
         Try
+            Dim Texty As String() = {Skupina2, Info1, Info2, Info3, Info4, Info5, Info6, Poznamka}
+            Dim Jmena As String() = {"@Skupina2", "@Info1", "@Info2", "@Info3", "@Info4", "@Info5", "@Info6", "@Poznamka"}
+            For i As Integer = 0 To Jmena.Length - 1
+                cm.Parameters.AddWithValue(Jmena(i), Texty(i) & "")
+            Next
+            cm.Parameters.AddWithValue("@Nova", If(Nova, 1, 0))
             cm.Parameters.AddWithValue("@S", IDSession)
             cm.Parameters.AddWithValue("@Skupina", Skupina)
             cm.Parameters.AddWithValue("@Vyrobce", Vyrobce)

@@ -283,5 +283,30 @@ Public Class Skupina
             Database.Close(cm)
         End Try
     End Sub
+    ''' <summary>Zaradi vsechny karty skupin s nazvem do struktury skladu podle jejich nazvu.</summary>
+    Public Shared Sub AktulizovatPrirazeniNazvu()
+        Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET ID_Sortiment=(SELECT ID_Sortiment FROM SKLAD_CIS_Nazvy WHERE ID=SKLAD_Produkty.ID_Nazev), " &
+                                 "ID_Podskupina=(SELECT S.ID_Skupina FROM SKLAD_CIS_Nazvy N JOIN SKLAD_CIS_Sortimenty S ON S.ID=N.ID_Sortiment WHERE N.ID=SKLAD_Produkty.ID_Nazev), " &
+                                 "ID_Skupina=(SELECT P.ID_Parent FROM SKLAD_CIS_Nazvy N JOIN SKLAD_CIS_Sortimenty S ON S.ID=N.ID_Sortiment JOIN SKLAD_CIS_ProduktoveSkupiny P ON P.ID=S.ID_Skupina WHERE N.ID=SKLAD_Produkty.ID_Nazev) " &
+                                 "WHERE isnull(ID_Nazev,0)>0 AND isnull(ID_Parent,0)<1", Database.Connection)
+        Try
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>Doplni kartam skupin radku relace importu ID vyrobce TecDoc podle nazvu jejich znacky (TECDOC_Brands).</summary>
+    Public Shared Sub AktualizovatTecDocID(ByVal IDSession As Integer)
+        Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET TecDoc_BrandID=(SELECT MIN(B.TecDoc_ID) FROM TECDOC_Brands B WHERE B.Name=SKLAD_Produkty.TecDoc_BrandName) " &
+                                 "WHERE isnull(ID_Parent,0)<1 AND EXISTS (SELECT 1 FROM TECDOC_Brands B WHERE B.Name=SKLAD_Produkty.TecDoc_BrandName) " &
+                                 "AND EXISTS (SELECT 1 FROM IMPORT_DiffDatabase I WHERE I.IDSession=@S AND I.Skupina=SKLAD_Produkty.Kod_Zbozi AND isnull(I.Vyrobce,'')=isnull(SKLAD_Produkty.TecDoc_BrandName,''))", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@S", IDSession)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
 End Class
 End Namespace

@@ -200,5 +200,36 @@ Public Class Struktura
         End Select
         Return True
     End Function
+    ''' <summary>Naplni seznam radky dotazu (ID, Nazev) s parametrem @ID; s Prazdna napred polozku -1. Vybere IDSelected.</summary>
+    Private Shared Sub Naplnit(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal SQL As String, ByVal ID As Integer, ByVal IDSelected As Integer, ByVal Prazdna As String)
+        Cbo.Items.Clear()
+        If Prazdna <> "" Then Cbo.Items.Add(-1, Prazdna)
+        Dim cm As New SqlCommand(SQL, Database.Connection)
+        cm.Parameters.AddWithValue("@ID", ID)
+        Dim rd As SqlDataReader = cm.ExecuteReader
+        Try
+            While rd.Read
+                Cbo.Items.Add(CInt(rd(0)), Trim(rd(1) & ""))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Cbo.Value = IDSelected
+    End Sub
+
+    ''' <summary>Seznam skupin (uroven 1); Prazdna je text prvni polozky -1 ("" zadna).</summary>
+    Public Shared Sub GetList_Skupiny(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer, Optional ByVal Prazdna As String = "")
+        Naplnit(Cbo, "SELECT ID, Nazev FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID_Level=1 ORDER BY Nazev", -1, IDSelected, Prazdna)
+    End Sub
+
+    ''' <summary>Seznam podskupin skupiny IDSkupina (-1 vsech).</summary>
+    Public Shared Sub GetList_Podskupiny(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer, Optional ByVal IDSkupina As Integer = -1, Optional ByVal Prazdna As String = "")
+        Naplnit(Cbo, "SELECT ID, Nazev FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID_Level=2 AND (@ID<1 OR ID_Parent=@ID) ORDER BY Nazev", IDSkupina, IDSelected, Prazdna)
+    End Sub
+
+    ''' <summary>Seznam sortimentu.</summary>
+    Public Shared Sub GetList_Sortimenty(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer)
+        Naplnit(Cbo, "SELECT ID, Nazev FROM SKLAD_CIS_Sortimenty ORDER BY Nazev", -1, IDSelected, "")
+    End Sub
 End Class
 End Namespace

@@ -90,5 +90,28 @@ Public Class Produktove
             Database.Close(cm)
         End Try
     End Sub
+    ''' <summary>
+    ''' Navrhne pultove ceny (NavrhnoutPultovouCenuProduktu) karet produktu dodavatele IDDodavatel
+    ''' z relace importu IDSession v cenove oblasti IDArea; zamcene ceny jen s PrepsatZamcene.
+    ''' Zaokrouhlit zaokrouhli na cela cisla, jinak na dve desetinna mista.
+    ''' </summary>
+    Public Shared Sub NavrhnoutPultoveCenyProduktu(ByVal IDDodavatel As Integer, ByVal IDArea As Integer, ByVal IDSession As Integer, ByVal PrepsatZamcene As Boolean, ByVal Zaokrouhlit As Boolean)
+        Dim IDs As New List(Of Integer)
+        Dim cm As New SqlCommand("SELECT DISTINCT P.ID FROM IMPORT_DiffDatabase I JOIN SKLAD_Produkty P ON P.ID=I.IDProdukt WHERE I.IDSession=@S AND P.ID_Dodavatel=@D AND (@Prepsat=1 OR isnull(P.Price_Locked,0)=0)", Database.Connection)
+        cm.Parameters.AddWithValue("@S", IDSession)
+        cm.Parameters.AddWithValue("@D", IDDodavatel)
+        cm.Parameters.AddWithValue("@Prepsat", If(PrepsatZamcene, 1, 0))
+        Dim rd As SqlDataReader = cm.ExecuteReader
+        Try
+            While rd.Read
+                IDs.Add(CInt(rd(0)))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        For Each ID In IDs
+            NavrhnoutPultovouCenuProduktu(ID, If(Zaokrouhlit, 0, 2), IDArea)
+        Next
+    End Sub
 End Class
 End Namespace
