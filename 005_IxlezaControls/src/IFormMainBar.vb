@@ -923,6 +923,7 @@ Public Class IFormMainBar
         Historical = 0
         ' 008's import designers: no preset range.
         Normal = 0
+        StartCurrentMonth = CurrentMonth
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -10,9 +10,27 @@ Public Class DifferencialDatabase
                                       ByVal Info1 As String, ByVal Info2 As String, ByVal Info3 As String, ByVal Info4 As String, ByVal Info5 As String, ByVal Info6 As String,
                                       ByVal IDProdukt As Integer, ByVal Cena As Double, ByVal Kod As String, ByVal Overeno As Boolean, ByVal Znacka As String,
                                       ByVal Nazev As String, ByVal EAN As String, ByVal Rovnocennost As Integer, ByVal Prefix As String, ByVal MinMnozstvi As Double, ByVal Poznamka As String)
-        Dim cm As New SqlCommand("INSERT INTO IMPORT_DiffDatabase (IDSession, Skupina, Vyrobce, IDProdukt, Cena, Kod, Overeno, Znacka, Nazev, EAN, Rovnocennost, Prefix, MinMnozstvi) " &
-                                 "VALUES (@S, @Skupina, @Vyrobce, @IDProdukt, @Cena, @Kod, @Overeno, @Znacka, @Nazev, @EAN, @Rovnocennost, @Prefix, @MinMnozstvi)", Database.Connection)
+        InsertImportRow(IDSession, Skupina, Skupina2, Vyrobce, Info1, Info2, Info3, Info4, Info5, Info6, IDProdukt, Cena, Kod, Overeno, Znacka, Nazev, EAN, Rovnocennost, Prefix, MinMnozstvi, Poznamka, False)
+    End Sub
+
+    ''' <summary>
+    ''' Zapise jeden radek importu do relace IDSession; Info1 az Info6 jsou dalsi udaje radku (import
+    ''' skupin: nazev, sortiment, podskupina, skupina, dodatecny nazev, poznamka), IDProdukt se
+    ''' uchova i jako IDImport (import skupin v nem predava ID vyrobce TecDoc), Nova oznaci nove karty.
+    ''' </summary>
+    Public Shared Sub InsertImportRow(ByVal IDSession As Integer, ByVal Skupina As String, ByVal Skupina2 As String, ByVal Vyrobce As String,
+                                      ByVal Info1 As String, ByVal Info2 As String, ByVal Info3 As String, ByVal Info4 As String, ByVal Info5 As String, ByVal Info6 As String,
+                                      ByVal IDProdukt As Integer, ByVal Cena As Double, ByVal Kod As String, ByVal Overeno As Boolean, ByVal Znacka As String,
+                                      ByVal Nazev As String, ByVal EAN As String, ByVal Rovnocennost As Integer, ByVal Prefix As String, ByVal MinMnozstvi As Double, ByVal Poznamka As String, ByVal Nova As Boolean)
+        Dim cm As New SqlCommand("INSERT INTO IMPORT_DiffDatabase (IDSession, Skupina, Skupina2, Vyrobce, Info1, Info2, Info3, Info4, Info5, Info6, IDProdukt, IDImport, Cena, Kod, Overeno, Znacka, Nazev, EAN, Rovnocennost, Prefix, MinMnozstvi, Poznamka, Nova) " &
+                                 "VALUES (@S, @Skupina, @Skupina2, @Vyrobce, @Info1, @Info2, @Info3, @Info4, @Info5, @Info6, @IDProdukt, @IDProdukt, @Cena, @Kod, @Overeno, @Znacka, @Nazev, @EAN, @Rovnocennost, @Prefix, @MinMnozstvi, @Poznamka, @Nova)", Database.Connection)
         Try
+            Dim Texty As String() = {Skupina2, Info1, Info2, Info3, Info4, Info5, Info6, Poznamka}
+            Dim Jmena As String() = {"@Skupina2", "@Info1", "@Info2", "@Info3", "@Info4", "@Info5", "@Info6", "@Poznamka"}
+            For i As Integer = 0 To Jmena.Length - 1
+                cm.Parameters.AddWithValue(Jmena(i), Texty(i) & "")
+            Next
+            cm.Parameters.AddWithValue("@Nova", If(Nova, 1, 0))
             cm.Parameters.AddWithValue("@S", IDSession)
             cm.Parameters.AddWithValue("@Skupina", Skupina)
             cm.Parameters.AddWithValue("@Vyrobce", Vyrobce)
@@ -63,6 +81,49 @@ Public Class DifferencialDatabase
             End Try
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Radky importu zapisovane po davkach: AddRow_* je sbira, a jakmile jich je Velikost, zapise je
+    ''' (OnSaveBatch je pak True); CommitAndClear zapise zbytek.
+    ''' </summary>
+    Public Class InsertBatch
+        Private ReadOnly Velikost As Integer
+        Private ReadOnly Radky As New List(Of Object())
+        Private Ulozeno As Boolean
+
+        Public Sub New(ByVal Velikost As Integer)
+            Me.Velikost = Math.Max(1, Velikost)
+        End Sub
+
+        ''' <summary>Radek importu zamen: skupina a znacka, jeji zamena (nahrada) se znackou a poznamka.</summary>
+        Public Sub AddRow_ImportReplacing(ByVal Overeno As Boolean, ByVal IDSession As Integer, ByVal Skupina As String, ByVal SkupinaZamena As String, ByVal Vyrobce As String, ByVal VyrobceZamena As String, ByVal Poznamka As String)
+            Radky.Add({IDSession, Skupina, SkupinaZamena, Vyrobce, VyrobceZamena, Poznamka, If(Overeno, 1, 0)})
+            Ulozeno = False
+            If Radky.Count >= Velikost Then CommitAndClear() : Ulozeno = True
+        End Sub
+
+        ''' <summary>True, kdyz posledni AddRow_* zapsal davku.</summary>
+        Public ReadOnly Property OnSaveBatch As Boolean
+            Get
+                Return Ulozeno
+            End Get
+        End Property
+
+        Public Sub CommitAndClear()
+            For Each r In Radky
+                Dim cm As New SqlCommand("INSERT INTO IMPORT_DiffDatabase (IDSession, Skupina, Skupina2, Vyrobce, Vyrobce2, Poznamka, Overeno) VALUES (@S, @Skupina, @Skupina2, @Vyrobce, @Vyrobce2, @Poznamka, @Overeno)", Database.Connection)
+                Try
+                    For i As Integer = 0 To 6
+                        cm.Parameters.AddWithValue({"@S", "@Skupina", "@Skupina2", "@Vyrobce", "@Vyrobce2", "@Poznamka", "@Overeno"}(i), r(i))
+                    Next
+                    cm.ExecuteNonQuery()
+                Finally
+                    Database.Close(cm)
+                End Try
+            Next
+            Radky.Clear()
+        End Sub
+    End Class
 
     ''' <summary>Smaze radky relace; -1 smaze vsechny relace.</summary>
     Public Shared Sub ClearDifferentialDatabase(ByVal IDSession As Integer)
