@@ -101,9 +101,16 @@ Partial Public Class Produktove
         NavrhnoutPultoveCenySkupin(Level, IDSkupina, IDArea, IDDodavatel, PrepsatZamcene, False, JenBezCeny, IDMena)
     End Sub
 
-    ''' <summary>Navrhne pultove ceny vsech produktu dodavatele v oblasti IDArea.</summary>
-    Public Shared Sub NavrhnoutPultoveCenyProduktu(ByVal IDDodavatel As Integer, ByVal IDArea As Integer, ByVal IDMena As Integer, ByVal PrepsatZamcene As Boolean, ByVal JenBezCeny As Boolean)
-        NavrhnoutPultoveCenySkupin(UrovenSkladu.Vse, -1, IDArea, IDDodavatel, PrepsatZamcene, False, JenBezCeny, IDMena)
+    ''' <summary>
+    ''' Navrhne pultove ceny produktu dodavatele v oblasti IDArea: vsech (IDSession -1, generator 043),
+    ''' nebo jen karet z relace importu IDSession (import skupin 022).
+    ''' </summary>
+    Public Shared Sub NavrhnoutPultoveCenyProduktu(ByVal IDDodavatel As Integer, ByVal IDArea As Integer, ByVal IDSession As Integer, ByVal PrepsatZamcene As Boolean, ByVal JenBezCeny As Boolean)
+        If IDSession > 0 Then
+            NavrhnoutPultoveCenyImportu(IDDodavatel, IDArea, IDSession, PrepsatZamcene, False)
+        Else
+            NavrhnoutPultoveCenySkupin(UrovenSkladu.Vse, -1, IDArea, IDDodavatel, PrepsatZamcene, False, JenBezCeny, -1)
+        End If
     End Sub
 
     ''' <summary>Je mena IDMena cizi (ne hlavni obchodni mena a ne -1)?</summary>

@@ -95,7 +95,7 @@ Public Class Produktove
     ''' z relace importu IDSession v cenove oblasti IDArea; zamcene ceny jen s PrepsatZamcene.
     ''' Zaokrouhlit zaokrouhli na cela cisla, jinak na dve desetinna mista.
     ''' </summary>
-    Public Shared Sub NavrhnoutPultoveCenyProduktu(ByVal IDDodavatel As Integer, ByVal IDArea As Integer, ByVal IDSession As Integer, ByVal PrepsatZamcene As Boolean, ByVal Zaokrouhlit As Boolean)
+    Private Shared Sub NavrhnoutPultoveCenyImportu(ByVal IDDodavatel As Integer, ByVal IDArea As Integer, ByVal IDSession As Integer, ByVal PrepsatZamcene As Boolean, ByVal Zaokrouhlit As Boolean)
         Dim IDs As New List(Of Integer)
         Dim cm As New SqlCommand("SELECT DISTINCT P.ID FROM IMPORT_DiffDatabase I JOIN SKLAD_Produkty P ON P.ID=I.IDProdukt WHERE I.IDSession=@S AND P.ID_Dodavatel=@D AND (@Prepsat=1 OR isnull(P.Price_Locked,0)=0)", Database.Connection)
         cm.Parameters.AddWithValue("@S", IDSession)
