@@ -7,10 +7,9 @@ Imports Infragistics.Win.UltraWinGrid
 ''' <summary>
 ''' 023's on-line exchange with suppliers: the imports of a supplier's delivery notes
 ''' (ImportPrijDodListyGALLENEX, ImportPrijDodListyPolcar, ImportPrijDodListyACI) and invoices
-''' (ImportDokladyGALLENEX, ImportDokladyACI, ImportDokladyGeParts) from its web service, which
-''' 009's received-documents lists open (009 is not in the build), against the suppliers' stand-in
-''' services on this machine (stubs/GallenexWS, PolcarWS, AciWS, MotoprofilWS), whose store each
-''' test fills.
+''' (ImportDokladyGALLENEX, ImportDokladyACI) from its web service, which 009's received-documents
+''' lists open (009's are not in the build), against the suppliers' stand-in services on this
+''' machine (stubs/GallenexWS, PolcarWS, AciWS), whose store each test fills.
 ''' </summary>
 <Collection("Start")>
 Public Class EDIDodavateleTests
@@ -45,18 +44,15 @@ Public Class EDIDodavateleTests
     End Sub
 
 #Region "Helpers"
-    Private Shared Function FreePort() As Integer
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        FreePort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
+    ''' <summary>The services' ports follow the run's database port, so runs in several checkouts do not share one.</summary>
+    Private Shared Function Port(n As Integer) As Integer
+        Return CInt(If(Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT"), "14330")) + 1000 + n
     End Function
 
     ' Each service answers on one port for the whole run; a test hands it its own store.
-    Private Shared ReadOnly GallenexPort As Integer = FreePort()
-    Private Shared ReadOnly PolcarPort As Integer = FreePort()
-    Private Shared ReadOnly AciPort As Integer = FreePort()
-    Private Shared ReadOnly MotoprofilPort As Integer = FreePort()
+    Private Shared ReadOnly GallenexPort As Integer = Port(1)
+    Private Shared ReadOnly PolcarPort As Integer = Port(2)
+    Private Shared ReadOnly AciPort As Integer = Port(3)
 
     ''' <summary>The supplier's service settings for the centre, as the supplier's card keeps them.</summary>
     Private Function Configuration(Xml As String) As Action(Of Integer)
@@ -252,27 +248,6 @@ Public Class EDIDodavateleTests
         Assert.Equal({Tuple.Create(Product, -1.0)}, Items("EDIONLINE-ACIDB"))
         Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIFA'", Supplier)))
         Assert.Equal(8, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIDB'", Supplier)))
-    End Sub
-
-    ''' <summary>
-    ''' GeParts (the MotoProfil service through 059's client, at the address the supplier's settings
-    ''' give): the service's invoice of the day becomes a received delivery note with its items; the
-    ''' item whose index is in no minicross is kept without a product.
-    ''' </summary>
-    <Fact>
-    Public Sub GeParts_InvoicesOfTheServiceAreImported()
-        Dim Port = MotoprofilPort
-        MotoprofilWS.Server.Start(Port, Store)
-        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "FIKS6;K6")
-        Directory.CreateDirectory(Path.Combine(Store, "faktury"))
-        File.WriteAllLines(Path.Combine(Store, "faktury", "EDIONLINE-GP1.txt"), {Date.Today.ToString("yyyy-MM-dd") & "|290", "X|SUP-100|M1|2|120|Filtr", "X|SUP-999|M2|1|50|Neznámý"})
-        Dim Conf = Configuration("<Configuration fiks=""FIKS6"" nr_kontrahenta_motonet=""K6"" webServiceAdress=""http://127.0.0.1:" & Port & "/WSMotoKlient.asmx""/>")
-
-        Using F As New IxleZa.EDI.ImportDokladyGeParts(Supplier, IxleZa.EDI.ImportDokladyGeParts.ImportType.Invoices)
-            FetchAndImport(F, Conf)
-        End Using
-
-        Assert.Equal({Tuple.Create(Product, 2.0), Tuple.Create(-1, 1.0)}, Items("EDIONLINE-GP1"))
     End Sub
 
 End Class

@@ -60,6 +60,8 @@ Public Class Server
         Dim b = Text.Encoding.UTF8.GetBytes(Obsah)
         ctx.Response.StatusCode = Status
         ctx.Response.ContentType = "text/xml; charset=utf-8"
+        ctx.Response.ContentLength64 = b.Length
+        ctx.Response.KeepAlive = False
         ctx.Response.OutputStream.Write(b, 0, b.Length)
         ctx.Response.Close()
     End Sub

@@ -58,6 +58,8 @@ Public Class Server
             Dim b = Text.Encoding.UTF8.GetBytes(New XElement(Soap + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", Soap), New XElement(Soap + "Body", odpoved)).ToString(SaveOptions.DisableFormatting))
             ctx.Response.StatusCode = status
             ctx.Response.ContentType = "text/xml; charset=utf-8"
+            ctx.Response.ContentLength64 = b.Length
+            ctx.Response.KeepAlive = False
             ctx.Response.OutputStream.Write(b, 0, b.Length)
             ctx.Response.Close()
         End While
