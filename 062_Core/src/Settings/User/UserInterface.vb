@@ -43,5 +43,23 @@ Public Class ConatactCenter
     Public Shared Function PrintDeliveryNotesForInvoice(ByVal IDUzivatel As Integer) As Boolean
         Return UserInterface.Hodnota(SET_PrintDeliveryNotesForInvoice, IDUzivatel)
     End Function
+
+    Friend Const SET_ZobrazovatVsechnaStrediska As Integer = 30000060
+    Friend Const SET_VymazatAktivnihoPartnera As Integer = 30000061
+
+    ''' <summary>Podoba seznamu produktu v kosiku kontaktniho centra.</summary>
+    Public Enum EProductListInterface
+        Compact = 0
+    End Enum
+
+    ''' <summary>Kosik ukazuje polozky vsech stredisek, ne jen aktualniho.</summary>
+    Public Shared Function ZobrazovatVsechnaStrediska(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(SET_ZobrazovatVsechnaStrediska, IDUzivatel)
+    End Function
+
+    ''' <summary>Po uzavreni kosiku vymazat aktivniho partnera (dalsi zakaznik).</summary>
+    Public Shared Function VymazatAktivnihoPartnera(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(SET_VymazatAktivnihoPartnera, IDUzivatel)
+    End Function
 End Class
 End Namespace
