@@ -739,4 +739,18 @@ Partial Public Class Translator
     End Property
 #End Region
 
+    ''' <summary>Text for a "<LS:n#>" key (the number between the markers); a key without text gives the marker.</summary>
+    Public Shared ReadOnly Property LocalizedStringByKey(ByVal IDString As String) As String
+        Get
+            Return LocalizedString(CInt(Val(Replace(Replace(IDString, "<LS:", ""), "#>", ""))))
+        End Get
+    End Property
+
+    ''' <summary>Text number IDString in the active language; blank text gives the marker.</summary>
+    Public Shared ReadOnly Property LocalizedString(ByVal IDString As Integer) As String
+        Get
+            Return IIf(Trim(LocalizedString2(IDString) & "").Length > 0, LocalizedString2(IDString), "<nolabel:" & TSaver.ActiveLanguage.ToString & ">")
+        End Get
+    End Property
+
 End Class
