@@ -39,6 +39,9 @@ Public Class VydejkyTests
         Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE Cislo_Dokladu LIKE N'T052B-%')")
         Value("DELETE FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE Cislo_Dokladu LIKE N'T052B-%')")
         Value("DELETE FROM DOKLADY WHERE Cislo_Dokladu LIKE N'T052B-%'")
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy=N'T052D odběratel')")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy=N'T052D odběratel'")
+        Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100045021")
         Value("UPDATE UZIVATELE SET Is_Pokladna=NULL WHERE ID=1")
     End Sub
 
@@ -248,6 +251,90 @@ Public Class VydejkyTests
         ' Two items of 2 pieces at 40, totalled once the notes are on the invoice.
         Assert.Equal(160.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", Faktura)))
         Assert.Equal(Doprava, CInt(Value("SELECT ID_Doprava FROM DOKLADY WHERE ID=@ID", Faktura)))
+    End Sub
+#End Region
+
+#Region "Delivery-note list and manual invoicing"
+    ''' <summary>Opens VYDEJKY as 020's MainForm.RunModuleInternal does (right 360, frmVydejky).</summary>
+    Private Shared Function OpenVydejky() As Form
+        Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(360))
+        Dim F As New IxleZa.Vydej.frmVydejky
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    ''' <summary>A delivery note of a new customer, dispatched today, with two items of 2 pieces at 40.</summary>
+    Private Function VydejkaOdberatele() As Integer
+        Dim Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (N'T052D odběratel') SELECT SCOPE_IDENTITY()"))
+        Dim ID = Vydejka(Karta("T052D-1", 6), Karta("T052D-2", 6), Odberatel)
+        Value("UPDATE DOKLADY_Prijemky SET Datum_Expedice=getdate() WHERE ID=@ID", ID)
+        Return ID
+    End Function
+
+    ''' <summary>
+    ''' Selects the note's row in the list, runs the tool Realizace (manual invoicing, FrmFakturace)
+    ''' and issues an invoice with btnFaktura; closes every message and gives their count.
+    ''' </summary>
+    Private Shared Function Fakturovat(ID As Integer) As Integer
+        Dim Zpravy As Integer = 0
+        Using F = OpenVydejky()
+            Dim Grd = Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(F, "Grd")
+            Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = ID).Selected = True
+            Dim Ctl = Find(Of IxleZa.Vydej.ctlVydejky)(F, "AX_Seznam_Vydejky1")
+            Dim Bar = DirectCast(Ctl.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+            GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools("Realizace")})
+            Application.DoEvents()
+            Dim Ff = Application.OpenForms.OfType(Of IxleZa.Vydej.FrmFakturace).Single
+            Using Tick As New Timer With {.Interval = 100}
+                AddHandler Tick.Tick, Sub()
+                                          Dim Dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(d) d.Visible AndAlso d.Modal)
+                                          If Dlg Is Nothing Then Return
+                                          Zpravy += 1
+                                          Dlg.Close()
+                                      End Sub
+                Tick.Start()
+                Find(Of Ixleza.Controls.IStandardButton)(Ff, "btnFaktura").PerformClick()
+                Tick.Stop()
+            End Using
+            Application.DoEvents()
+            Ff.Dispose()
+        End Using
+        Return Zpravy
+    End Function
+
+    ''' <summary>VYDEJKY lists a delivery note with its customer and its two items, not yet invoiced.</summary>
+    <Fact>
+    Public Sub VYDEJKY_ListsTheDeliveryNote()
+        Dim ID = VydejkaOdberatele()
+        Using F = OpenVydejky()
+            Dim Grd = Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(F, "Grd")
+            Dim R = Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(x) CInt(x.Cells("ID").Value) = ID)
+            Assert.Equal("T052D odběratel", R.Cells("Dodavatel").Value.ToString)
+            Assert.Equal(2, CInt(R.Cells("Polozky").Value))
+            Assert.Equal("Nevyfakturováno", R.Cells("StavFakturace").Value.ToString)
+        End Using
+    End Sub
+
+    ''' <summary>Manual invoicing from the list makes an invoice of the note's items, dated of supply today.</summary>
+    <Fact>
+    Public Sub VYDEJKY_Realizace_InvoicesTheSelectedNote()
+        Dim ID = VydejkaOdberatele()
+        Fakturovat(ID)
+        Dim Faktura = CInt(Value("SELECT max(ID_Doklad) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", ID))
+        Assert.True(Faktura > 0)
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID AND isnull(ID_Doklad,-1)<>" & Faktura, ID)))
+        Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID=@ID", Faktura)))
+        Assert.Equal(Date.Today, CDate(Value("SELECT DUZP FROM DOKLADY WHERE ID=@ID", Faktura)).Date)
+    End Sub
+
+    ''' <summary>A cash customer's invoice over the cash-invoice limit is refused with a message; nothing is invoiced.</summary>
+    <Fact>
+    Public Sub VYDEJKY_Realizace_RefusesACashInvoiceOverTheLimit()
+        Value("INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (100045021, N'100')")
+        Dim ID = VydejkaOdberatele()
+        Assert.Equal(1, Fakturovat(ID))
+        Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID AND ID_Doklad=-1", ID)))
     End Sub
 #End Region
 End Class

@@ -77,4 +77,6 @@ Public Enum SearchOptions
     Name = StartWith
     ' Hledani v celem textu (cast Ceny, 043).
     Everywhere = Contains
+    ' Rucni fakturace vydejek (052): hledani v celem textu.
+    Conatining = Contains
 End Enum

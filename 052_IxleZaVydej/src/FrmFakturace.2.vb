@@ -89,7 +89,7 @@ Partial Public Class FrmFakturace
                 "ORDER BY		DOKLADY_Prijemky.ID Desc "
             ' Collects the note IDs so that NacistPolozky runs once for every listed note.
             Dim ListPrijemek As New List(Of Integer)
-            SqlCmd.Connection = Database.Connection
+            SqlCmd.Connection = Core.NETCore.Database.Connection
             Reader = SqlCmd.ExecuteReader()
             'Fill Grid
             treeFakturace.Nodes.Clear()
@@ -145,10 +145,10 @@ Partial Public Class FrmFakturace
             GetFakturaceInfo()
             Prepocet()
         Catch ex As Exception
-            ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         Finally
             ' Runs even on failure, so the reader is closed and the tree leaves update mode.
-            Database.Close(Reader, SqlCmd)
+            Core.NETCore.Database.Close(Reader, SqlCmd)
             treeFakturace.EndUpdate()
             Me.Set_Tlacitka()
         End Try

@@ -313,7 +313,7 @@ Partial Public Class FrmFakturace
     ''' customer's currency. The first mismatch shows one message and returns False.
     ''' </summary>
     Private Function ValidateItems() As Boolean
-        Dim PartnerIDCurrency As Integer = Partneri.Partner.IDCurrency(iIDPartner)
+        Dim PartnerIDCurrency As Integer = NETCore.Partneri.Partner.IDCurrency(iIDPartner)
         Dim P As UltraTreeNode
         Dim N As UltraTreeNode
         For Each P In treeFakturace.Nodes

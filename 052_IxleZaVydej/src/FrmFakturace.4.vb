@@ -44,7 +44,7 @@ Partial Public Class FrmFakturace
                 Dim dblLimit As Double = Core.Config.Global.Documents.Output.O.CashDocLimitParagon
                 ' A limit of zero or less turns the check off. With a limit of 10 000, a total of
                 ' 10 500 is blocked and a total of exactly 10 000 passes.
-                If dblLimit < cSysnum(lblCelkemSDPH.Text) And dblLimit > 0 Then
+                If dblLimit < Database.cSysnum(lblCelkemSDPH.Text) And dblLimit > 0 Then
                     Ixleza.Controls.UI.MsgboxTranslated("Je překročen maximální limit pro vystavení paragonu." & vbCrLf & "Limit je " & Format(dblLimit, "# ### ##0.00") & Currency.Currency.Zkratka & vbCrLf & "Paragon nelze vystavit.", MsgBoxStyle.Information)
                     Exit Sub
                 End If
@@ -53,7 +53,7 @@ Partial Public Class FrmFakturace
                 ' was asked for, even if the partner normally pays by transfer.
                 If Partner.PaymentType(iIDPartner) = Core.NETCore.Payments.Enums.PaymentTypes.Cash Or PouzeHotove Then
                     Dim dblLimit As Double = Core.Config.Global.Documents.Output.O.CashDocLimitIvoice
-                    If dblLimit < cSysnum(lblCelkemSDPH.Text) And dblLimit > 0 Then
+                    If dblLimit < Database.cSysnum(lblCelkemSDPH.Text) And dblLimit > 0 Then
                         Ixleza.Controls.UI.MsgboxTranslated("Je překročen maximální limit pro vystavení faktury za hotové." & vbCrLf & "Limit je " & Format(dblLimit, "# ### ##0.00") & Currency.Currency.Zkratka & vbCrLf & "Fakturu nelze vystavit pokud neupravíte nastavení zákazníka na převodní příkaz.", MsgBoxStyle.Information)
                         Exit Sub
                     End If
@@ -78,7 +78,7 @@ Partial Public Class FrmFakturace
 
         Dim objCommand As New SqlCommand
         Dim objReader As SqlDataReader = Nothing
-        objCommand.Connection = Connection
+        objCommand.Connection = Database.Connection
 
         Try
 
@@ -253,7 +253,7 @@ Partial Public Class FrmFakturace
 
         Dim objCommand As New SqlCommand
         Dim objReader As SqlDataReader = Nothing
-        objCommand.Connection = Connection
+        objCommand.Connection = Database.Connection
 
         Try
 
@@ -425,7 +425,7 @@ Partial Public Class FrmFakturace
 
         Dim objCommand As New SqlCommand
         Dim objReader As SqlDataReader = Nothing
-        objCommand.Connection = Connection
+        objCommand.Connection = Database.Connection
 
         Try
             DisableCtrl()
@@ -528,7 +528,7 @@ Partial Public Class FrmFakturace
         ' Compares the delivery note's items in the database with the items checked in the tree.
         Dim objCommand As New SqlCommand
         Dim objReader As SqlDataReader = Nothing
-        objCommand.Connection = Connection
+        objCommand.Connection = Database.Connection
 
         Try
             Dim lstVydejkaCelkem As New List(Of Integer)

@@ -297,7 +297,7 @@ Public Class PCLVydejky
         End Get
     End Property
 
-    Public Function Add() As Int32
+    Public Overrides Function Add() As Int32
         Dim frm As Vydejka
         Dim id_partner As Int32
         Dim IDVydejka As Int32

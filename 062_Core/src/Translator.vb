@@ -113,7 +113,7 @@ Public Class Translator
         For i As Integer = 0 To nazvy.Length - 1
             q &= " WHEN " & (i + 1) & " THEN N'" & Ixleza.Controls.TSaver.TranslateObject(nazvy(i)) & "'"
         Next
-        Return q & " ELSE " & Jinak & " END AS [" & [Alias] & "]"
+        Return q & " ELSE CONVERT(nvarchar(50), " & Jinak & ") END AS [" & [Alias] & "]"
     End Function
 
     ''' <summary>SQL vyraz: stav potvrzeni vydejky zakaznikem (DOKLADY_Prijemky.IDCustomerConfirmation),

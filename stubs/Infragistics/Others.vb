@@ -155,6 +155,7 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property ShowExpansionIndicator As Integer
         Public Property ItemHeight As Integer
         Public Property Sort As Integer
+        Public Property ColumnSet As UltraTreeColumnSet
     End Class
 
     ''' <summary>A node: a TreeNode whose Name is its key.</summary>
@@ -305,6 +306,8 @@ Namespace Infragistics.Win.UltraWinTree
         Friend Sub New(b As TreeNodeCollection)
             _base = b
         End Sub
+        ' The look of the nodes in this collection (052 FrmFakturace sets their column set).
+        Public ReadOnly Property Override As New NodeOverride
         Default Public ReadOnly Property Item(indexOrKey As Object) As UltraTreeNode
             Get
                 If TypeOf indexOrKey Is String Then Return CType(_base(CStr(indexOrKey)), UltraTreeNode)

@@ -128,6 +128,46 @@ Public Class [Global]
                 End Try
             End Get
         End Property
+        ''' <summary>Hodnota globalniho nastaveni SetID (Z_SYSTEM_GLOBAL_SETTING); chybejici radek = 0.</summary>
+        Private Function Nastaveni(ByVal SetID As Integer) As Double
+            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@ID", SetID)
+                Return Val(Replace(Cmd.ExecuteScalar & "", ",", "."))
+            Finally
+                NETCore.Database.Close(Cmd)
+            End Try
+        End Function
+        ''' <summary>Nejvyssi castka paragonu v hotovosti (SET_ID 100045020); 0 bez limitu.</summary>
+        Public ReadOnly Property CashDocLimitParagon As Double
+            Get
+                Return Nastaveni(100045020)
+            End Get
+        End Property
+        ''' <summary>Nejvyssi castka faktury za hotove (SET_ID 100045021); 0 bez limitu.</summary>
+        Public ReadOnly Property CashDocLimitIvoice As Double
+            Get
+                Return Nastaveni(100045021)
+            End Get
+        End Property
+        ''' <summary>DUZP vystavovanych dokladu je vzdy dnesni den (SET_ID 100045022).</summary>
+        Public ReadOnly Property CurrentDayAsDateOfSupply As Boolean
+            Get
+                Return Nastaveni(100045022) <> 0
+            End Get
+        End Property
+        ''' <summary>Smi se vystavit faktura se zapornou castkou (SET_ID 100045023).</summary>
+        Public ReadOnly Property AllowCreateNegativInvoice As Boolean
+            Get
+                Return Nastaveni(100045023) <> 0
+            End Get
+        End Property
+        ''' <summary>Smi se vystavit paragon se zapornou castkou (SET_ID 100045024).</summary>
+        Public ReadOnly Property AllowCreateNegativParagon As Boolean
+            Get
+                Return Nastaveni(100045024) <> 0
+            End Get
+        End Property
     End Class
 
     Public Class Enums

@@ -11,5 +11,8 @@ Public MustInherit Class IxlezaInterface_Vydejky
     ''' <summary>Pruvodce vystavenim dobropisu k vydejkam (zpetne listy 027).</summary>
     Public MustOverride Sub UI_ShowCreditNoteWizard()
 
+    ''' <summary>Vystavi novou vydejku (partner vybrany ze seznamu) a otevre ji; vraci jeji ID, -1 bez vydejky.</summary>
+    Public MustOverride Function Add() As Integer
+
 End Class
 End Namespace

@@ -5,7 +5,7 @@ Namespace NETCore.Warehouse
 ''' Prevody mezi sklady (DOKLADY_Prevody): drzi rozhrani, ktere pri startu preda MapClasses
 ''' (SetNew), vraci ho (GetNew), a k polozce prevodu pridava polozky s ni vazane.
 ''' </summary>
-Public Class Transfer
+Partial Public Class Transfer
     Private Shared iInterface As IxlezaInterface_Transfer = Nothing
 
     Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Transfer)

@@ -3,7 +3,7 @@ Namespace NETCore.Warehouse
 ''' Seznamy skladu (PROVOZOVNY_CIS_Sklady) a druhu prijmu a vydeje (DOKLADY_CIS_Druh_Prijmu,
 ''' DOKLADY_CIS_Druh_Vydeje) pro formulare.
 ''' </summary>
-Public Class UI
+Partial Public Class UI
 
     ''' <summary>Volby seznamu skladu: vybrany sklad a omezeni na stredisko (-1 vsechna).</summary>
     Public Class WarehouseListOptions

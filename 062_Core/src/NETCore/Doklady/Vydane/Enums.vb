@@ -56,6 +56,10 @@ Namespace NETCore.Doklady.Vydane.Enums
         Klasicka = 1
         Zalohova = 2
         FakturaZalohova = 2
+        ' Druhy, jak je vystavuje rucni fakturace vydejek (052 FrmFakturace).
+        VydanaFaktura = 1
+        DobropisPrijmovy = 6
+        DobropisVydajovy = 8
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>

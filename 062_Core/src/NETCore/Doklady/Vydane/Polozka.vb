@@ -44,9 +44,21 @@ Public Class Polozka
     End Property
 
     ''' <summary>Skladovy doklad (vydejka) polozky (ID_Prijemka).</summary>
-    Public Shared Function IDDokladSkladovy(ByVal ID As Integer) As Integer
-        Return Cislo("ID_Prijemka", ID)
-    End Function
+    Public Shared Property IDDokladSkladovy(ByVal ID As Integer) As Integer
+        Get
+            Return Cislo("ID_Prijemka", ID)
+        End Get
+        Set(ByVal value As Integer)
+            Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Prijemka=@V WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@V", value)
+                cm.Parameters.AddWithValue("@ID", ID)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
 
     Public Shared Function IDProdukt(ByVal ID As Integer) As Integer
         Return Cislo("ID_Produkt", ID)

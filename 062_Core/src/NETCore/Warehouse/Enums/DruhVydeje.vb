@@ -20,5 +20,7 @@ Public Enum DruhVydeje
     ZapisReklamovaneVeci = 28
     ''' <summary>Bezna vydejka zbozi (PCLVydejky.Add v 052).</summary>
     VydejkaMaterial = 1
+    ''' <summary>Vydejka polozek prevedenych pri rucni fakturaci (052 FrmFakturace).</summary>
+    Faktura = 1
 End Enum
 End Namespace

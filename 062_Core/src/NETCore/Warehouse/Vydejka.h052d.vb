@@ -1,0 +1,101 @@
+Imports System.Data.SqlClient
+Namespace NETCore.Warehouse
+''' <summary>
+''' Vydejky: clenove, ktere cte seznam vydejek (052 ctlVydejky) a rucni fakturace (FrmFakturace).
+''' </summary>
+Partial Public Class Vydejka
+
+    Private Shared Function Prikaz(ByVal SQL As String, ParamArray Hodnoty() As Object) As Object
+        Dim cm As New SqlCommand(SQL, Database.Connection)
+        Try
+            For i As Integer = 0 To Hodnoty.Length - 1
+                cm.Parameters.AddWithValue("@P" & i, If(Hodnoty(i), DBNull.Value))
+            Next
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Vydejku lze stornovat: neni stornovana a neni vyfakturovana (zadna jeji polozka nema doklad).</summary>
+    Public Shared Function StornoValidation(ByVal ID As Integer) As Boolean
+        Return Val(Prikaz("SELECT count(*) FROM DOKLADY_Prijemky WHERE ID=@P0 AND isnull(Je_Storno,0)=0", ID) & "") > 0 AndAlso
+               Val(Prikaz("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0 AND isnull(ID_Doklad,0)>0", ID) & "") = 0
+    End Function
+
+    ''' <summary>
+    ''' Storno doklad vydejky ID: nova vydejka tehoz odberatele se zapornymi mnozstvimi jejich polozek
+    ''' (vraci je na skladove karty), puvodni vydejka se oznaci stornovanou; vraci ID storno dokladu.
+    ''' </summary>
+    Public Shared Function CreateStornoDocument(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer) As Integer
+        If Not StornoValidation(ID) Then Return -1
+        Dim IDStorno As Integer = Create(Session, IDOdberatel(ID), IDPrijemce(ID), Enums.DruhVydeje.BeznyVydej, IDSklad(ID), False, -1)
+        If IDStorno < 1 Then Return -1
+        Prikaz("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi, Mnozstvi_Vydej, Cena_MJ, Cena_Celkem, Cena_Celkem_PoSleve) " &
+               "SELECT @P0, ID_Produkt, ID_SkladKarta, ID_MJ, -Mnozstvi, -Mnozstvi_Vydej, Cena_MJ, -Cena_Celkem, -Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID_Prijemka=@P1", IDStorno, ID)
+        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@P0 AND P.ID_SkladKarta=SKLAD_Karty.ID),0) " &
+               "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0)", ID)
+        Prikaz("UPDATE DOKLADY_Prijemky SET StornoDocument=1 WHERE ID=@P0", IDStorno)
+        Prikaz("UPDATE DOKLADY_Prijemky SET Je_Storno=1, Je_Storno_Datum=getdate(), Je_Storno_Uzivatel=@P1 WHERE ID=@P0", ID, CurrentConnection.mdCurrent.User.ID)
+        Return IDStorno
+    End Function
+
+    ''' <summary>
+    ''' Smaze vydejku ID s jejimi polozkami a vydane mnozstvi vrati na skladove karty. Vyfakturovanou
+    ''' vydejku nesmaze; vraci True, kdyz ji smazal.
+    ''' </summary>
+    Public Shared Function Delete(ByVal ID As Integer) As Boolean
+        If Val(Prikaz("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0 AND isnull(ID_Doklad,0)>0", ID) & "") > 0 Then Return False
+        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@P0 AND P.ID_SkladKarta=SKLAD_Karty.ID),0) " &
+               "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0)", ID)
+        Prikaz("DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0", ID)
+        Prikaz("DELETE FROM DOKLADY_Prijemky WHERE ID=@P0", ID)
+        Return True
+    End Function
+
+    ''' <summary>Odebere polozku IDPolozka z vydejky a jeji vydane mnozstvi vrati na skladovou kartu.</summary>
+    Public Shared Sub DeleteItem(ByVal IDPolozka As Integer, ByVal Dotaz As Boolean)
+        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT isnull(Mnozstvi_Vydej,0) FROM DOKLADY_Polozky WHERE ID=@P0),0) " &
+               "WHERE ID=(SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID=@P0)", IDPolozka)
+        Prikaz("DELETE FROM DOKLADY_Polozky WHERE ID=@P0", IDPolozka)
+    End Sub
+
+    ''' <summary>Nove cislo skupiny dokladu pro hromadny tisk (nejvyssi DocumentGroup + 1).</summary>
+    Public Shared Function GetNewDocumentGroupID() As Integer
+        Return CInt(Val(Prikaz("SELECT isnull(max(DocGroup),0)+1 FROM DOKLADY_Prijemky") & ""))
+    End Function
+
+    ''' <summary>Skupina dokladu vydejky pro hromadny tisk (DOKLADY_Prijemky.DocGroup).</summary>
+    Public Shared Property DocumentGroup(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Prikaz("SELECT DocGroup FROM DOKLADY_Prijemky WHERE ID=@P0", ID) & ""))
+        End Get
+        Set(ByVal value As Integer)
+            Prikaz("UPDATE DOKLADY_Prijemky SET DocGroup=@P1 WHERE ID=@P0", ID, value)
+        End Set
+    End Property
+
+    ''' <summary>Forma uhrady a doprava odberatele IDPartner do vydejky ID (jeho karta, SYSTEM_Kontakty).</summary>
+    Public Shared Sub ImportInfoOdberatel(ByVal ID As Integer, ByVal IDPartner As Integer)
+        Prikaz("UPDATE DOKLADY_Prijemky SET ID_Dodavatel=@P1, ID_FormaUhrady=isnull((SELECT ID_FormaUhrady FROM SYSTEM_Kontakty WHERE ID=@P1), ID_FormaUhrady) WHERE ID=@P0", ID, IDPartner)
+    End Sub
+
+    ''' <summary>Prijemce IDPartner do vydejky ID.</summary>
+    Public Shared Sub ImportInfoPrijemce(ByVal ID As Integer, ByVal IDPartner As Integer)
+        Prikaz("UPDATE DOKLADY_Prijemky SET ID_Prijemce=@P1 WHERE ID=@P0", ID, IDPartner)
+    End Sub
+
+    ''' <summary>Ceny polozek vydejky ID z prodejnich cen skladovych karet (Cena_Prodejni) po zmene odberatele.</summary>
+    Public Shared Sub UpdateItemsPrice(ByVal ID As Integer)
+        Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ=isnull((SELECT TOP 1 C.Cena_Prodejni FROM SKLAD_Karty K JOIN SKLAD_Produkty_Ceny C ON C.ID_Produkt=K.ID_Produkt WHERE K.ID=DOKLADY_Polozky.ID_SkladKarta), Cena_MJ) WHERE ID_Prijemka=@P0", ID)
+        Prikaz("UPDATE DOKLADY_Polozky SET Cena_Celkem=Cena_MJ*Mnozstvi, Cena_Celkem_PoSleve=Cena_MJ*Mnozstvi WHERE ID_Prijemka=@P0", ID)
+    End Sub
+
+    ''' <summary>Puvodni (vydany) doklad prvni polozky vydejky ID (DOKLADY_Polozky.ID_PuvodniDoklad); -1 zadny.</summary>
+    Public Shared Function GetOriginDocumentIDByFirstItem(ByVal ID As Integer) As Integer
+        Dim v As Object = Prikaz("SELECT TOP 1 ID_PuvodniDoklad FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0 ORDER BY ID", ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
+    End Function
+End Class
+End Namespace
