@@ -1,7 +1,7 @@
 -- 052 Vydej: the delivery-note list VYDEJKY (ctlVydejky) and the manual invoicing of delivery
 -- notes (FrmFakturace): document group for mass print, cancellation document, customer
 -- confirmation, loans; the customer's billing preference and credit blocks; an invoice's date of
--- supply; an item's origin document.
+-- supply; the delivery-note items view.
 ALTER TABLE DOKLADY_Prijemky ADD
     DocGroup int NULL,
     StornoDocument int NULL,
@@ -31,6 +31,18 @@ ALTER TABLE DOKLADY ADD
     DUZP datetime NULL
 GO
 
-ALTER TABLE DOKLADY_Polozky ADD
-    ID_PuvodniDoklad int NULL
+-- A delivery note's items with their product's names: the item's product (its group is the
+-- product's ID_Parent), group code, brand and supplier, as the invoicing tree and item list show them.
+CREATE VIEW v_DOKLADY_Polozky_Vydej AS
+SELECT DP.ID, DP.ID_Prijemka, DP.ID_Doklad,
+       isnull(G.Kod_Zbozi, '') + ' ' + isnull(P.Kod_Zbozi, '') AS FullItemName,
+       isnull(N.Nazev, P.Kod_Zbozi) AS Name, P.Kod_Zbozi AS ProductCode, G.Kod_Zbozi AS GroupCode,
+       P.TecDoc_BrandName AS BrandName, K.NazevFirmy AS SupplierName,
+       CASE WHEN isnull(DP.ID_Doklad, -1) > 0 THEN N'Vyfakturováno' ELSE N'Nevyfakturováno' END AS ItemState
+FROM DOKLADY_Polozky DP
+LEFT JOIN SKLAD_Produkty P ON P.ID = DP.ID_Produkt
+LEFT JOIN SKLAD_Produkty G ON G.ID = P.ID_Parent
+LEFT JOIN SKLAD_CIS_Nazvy N ON N.ID = P.ID_Nazev
+LEFT JOIN SYSTEM_Kontakty K ON K.ID = P.ID_Dodavatel
+WHERE isnull(DP.ID_Prijemka, 0) > 0
 GO

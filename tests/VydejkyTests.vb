@@ -7,7 +7,8 @@ Imports Infragistics.Win.UltraWinTree
 ''' (frmUhradaParagonu), the delivery cash desk that pays ticked documents with cash vouchers
 ''' (Core Pokladna.PokladniDoklad.Create and the payment it books in DOKLADY_Uhrady), and the
 ''' print and cancellation of a delivery note (Tisk_Vydejka, Vydejka_Storno, Core Warehouse.Vydejka),
-''' and SPRAVCE_FAKTURACE, the automatic invoicing of dispatched delivery notes (FrmFakturace_Automaticka).
+''' SPRAVCE_FAKTURACE, the automatic invoicing of dispatched delivery notes (FrmFakturace_Automaticka),
+''' and VYDEJKY, the delivery-note list (frmVydejky, ctlVydejky) with manual invoicing (FrmFakturace).
 ''' </summary>
 <Collection("Start")>
 Public Class VydejkyTests
@@ -266,9 +267,10 @@ Public Class VydejkyTests
 
     ''' <summary>A delivery note of a new customer, dispatched today, with two items of 2 pieces at 40.</summary>
     Private Function VydejkaOdberatele() As Integer
-        Dim Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (N'T052D odběratel') SELECT SCOPE_IDENTITY()"))
+        Dim Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, ID_Mena) VALUES (N'T052D odběratel', 1) SELECT SCOPE_IDENTITY()"))
         Dim ID = Vydejka(Karta("T052D-1", 6), Karta("T052D-2", 6), Odberatel)
-        Value("UPDATE DOKLADY_Prijemky SET Datum_Expedice=getdate() WHERE ID=@ID", ID)
+        Value("UPDATE DOKLADY_Prijemky SET Datum_Expedice=getdate(), ID_Mena_Cizi=1 WHERE ID=@ID", ID)
+        Value("UPDATE DOKLADY_Polozky SET Cena_Celkem_PoSleve_Cizi=Cena_Celkem_PoSleve WHERE ID_Prijemka=@ID", ID)
         Return ID
     End Function
 

@@ -91,9 +91,9 @@ Partial Public Class Vydejka
         Prikaz("UPDATE DOKLADY_Polozky SET Cena_Celkem=Cena_MJ*Mnozstvi, Cena_Celkem_PoSleve=Cena_MJ*Mnozstvi WHERE ID_Prijemka=@P0", ID)
     End Sub
 
-    ''' <summary>Puvodni (vydany) doklad prvni polozky vydejky ID (DOKLADY_Polozky.ID_PuvodniDoklad); -1 zadny.</summary>
+    ''' <summary>Puvodni (vydany) doklad prvni polozky vydejky ID (DOKLADY_Polozky.ID_Doklad_2); -1 zadny.</summary>
     Public Shared Function GetOriginDocumentIDByFirstItem(ByVal ID As Integer) As Integer
-        Dim v As Object = Prikaz("SELECT TOP 1 ID_PuvodniDoklad FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0 ORDER BY ID", ID)
+        Dim v As Object = Prikaz("SELECT TOP 1 ID_Doklad_2 FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0 ORDER BY ID", ID)
         If v Is Nothing OrElse IsDBNull(v) Then Return -1
         Return CInt(v)
     End Function

@@ -25,7 +25,10 @@ Public Class Vydejka
     ''' </summary>
     Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDOdberatel As Integer, ByVal IDPrijemce As Integer, ByVal Druh As Enums.DruhVydeje,
                                   ByVal IDSklad As Integer, ByVal Prevod As Boolean, ByVal IDObjednavka As Integer, Optional ByVal Options As CreateOptions = Nothing) As Integer
-        Return Prijemka.Zalozit(If(Prevod, Enums.DruhPohybu.PrevodZeSkladu, Enums.DruhPohybu.Vydej), Session, IDOdberatel, IDPrijemce, -1, Druh, IDSklad, IDObjednavka, Now)
+        Dim ID As Integer = Prijemka.Zalozit(If(Prevod, Enums.DruhPohybu.PrevodZeSkladu, Enums.DruhPohybu.Vydej), Session, IDOdberatel, IDPrijemce, -1, Druh, IDSklad, IDObjednavka, Now)
+        ' Vydejka, ktera jeste neni na zadnem dokladu, ma ID_Doklad -1 (jak ji hleda rucni fakturace vydejek).
+        If ID > 0 Then IDDoklad(ID) = -1
+        Return ID
     End Function
 
     ''' <summary>
