@@ -60,7 +60,7 @@ Partial Public Class ctlPolozkyDokladu
                         Dim IDReport As Integer = -1
                         Dim PrinterName As String = ""
 
-                        Dim SelectLabelPrintType As New TiskStitek
+                        Dim SelectLabelPrintType As New IxleZa.Prevod.TiskStitek
 
                         ' Cancelling the dialog prints nothing, even when rows are selected.
                         If SelectLabelPrintType.ShowDialog() = Windows.Forms.DialogResult.OK Then

@@ -981,5 +981,15 @@ Public Class Partner
     Private Shared Function SkupinaSloupec(ByVal Group As DefaultReportGroup) As String
         Return GetType(DefaultReportGroup).GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static).First(Function(f) CInt(f.GetValue(Nothing)) = CInt(Group)).Name
     End Function
+    ''' <summary>Dodavateli se na skladovy stitek tiskne cizi kod polozky (SYSTEM_Kontakty.TisknoutCiziKodNaSkladovyStitek = 1).</summary>
+    Public Shared Function TisknoutCiziKodNaSkladovyStitek(ByVal ID As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT TisknoutCiziKodNaSkladovyStitek FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return Val(cm.ExecuteScalar & "") = 1
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

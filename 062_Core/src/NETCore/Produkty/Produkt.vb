@@ -43,7 +43,7 @@ Public Class Produkt
     End Property
 
     ''' <summary>Kod (skladove cislo) produktu, SKLAD_Produkty.Kod_Zbozi; "" kdyz neni.</summary>
-    Public Shared ReadOnly Property KodProduktu(ByVal IDProdukt As Integer) As String
+    Public Shared Property KodProduktu(ByVal IDProdukt As Integer) As String
         Get
             Dim cm As New SqlCommand("SELECT Kod_Zbozi FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
             Try
@@ -53,6 +53,16 @@ Public Class Produkt
                 Database.Close(cm)
             End Try
         End Get
+        Set(ByVal value As String)
+            Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET Kod_Zbozi=@Kod WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@Kod", value)
+                cm.Parameters.AddWithValue("@ID", IDProdukt)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
     End Property
     ''' <summary>Vybrane produkty skupin (jeden na skupinu), pro dotaz na ceny.</summary>
     Public Class PriorizedProducts
