@@ -4,3 +4,52 @@ ALTER TABLE SKLAD_Produkty ADD Cizi_Kod nvarchar(100) NULL, ID_Stitek int NULL
 GO
 ALTER TABLE SYSTEM_Kontakty ADD TisknoutCiziKodNaSkladovyStitek int NULL
 GO
+
+-- The invoice editor's customer and recipient panels (ctlOdberatel, ctlPrijemce) on DOKLADY.
+ALTER TABLE DOKLADY ADD
+    ODB_Telefon nvarchar(50) NULL,
+    ODB_Banka_Ucet nvarchar(50) NULL,
+    ODB_Banka_Nazev nvarchar(100) NULL,
+    Adresa_PRJ_Stat nvarchar(100) NULL,
+    PRJ_Telefon nvarchar(50) NULL
+GO
+
+-- The invoice editor's extra document data (read with a LEFT JOIN, its sub-transport saved).
+CREATE TABLE DOKLADY_CustomInfo (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Doklad int NULL,
+    SentByEmail int NULL,
+    ID_Doprava_Poddoprava int NULL,
+    PrintedAsInvoice int NULL
+)
+GO
+
+-- The item list's query names each item's order.
+ALTER TABLE DOKLADY_Polozky ADD ID_Objednavka int NULL
+GO
+
+-- The invoice editor reads and sets the accounting rate and the supplier-document and note fields.
+ALTER TABLE DOKLADY ADD
+    Kurz_Ucto2 float NULL,
+    DokladDod_1_Typ nvarchar(30) NULL,
+    DokladDod_2_Typ nvarchar(30) NULL,
+    DokladDod_3_Typ nvarchar(30) NULL,
+    DokladDod_1 nvarchar(30) NULL,
+    DokladDod_2 nvarchar(30) NULL,
+    DokladDod_3 nvarchar(30) NULL,
+    nText1 nvarchar(10) NULL,
+    nText2 nvarchar(10) NULL
+GO
+
+-- Products by group as before, with the product's second name (SKLAD_Produkty.Nazev_2) that the
+-- item list shows.
+DROP VIEW std_Produkty
+GO
+
+CREATE VIEW std_Produkty AS
+SELECT P.ID, P.Kod_Zbozi, N.Nazev AS Nazev_Polozky, S.Nazev AS Sortiment, P.TecDoc_BrandName, MJ.Val_2 AS MJednotka_Zkratka, P.Nazev_2 AS Nazev2
+FROM SKLAD_Produkty P
+LEFT JOIN SKLAD_CIS_Nazvy N ON N.ID = P.ID_Nazev
+LEFT JOIN SKLAD_CIS_ProduktoveSkupiny S ON S.ID = P.ID_Sortiment
+LEFT JOIN a_Ciselnik MJ ON MJ.ID = P.ID_MJ_Zakladni
+GO

@@ -216,4 +216,59 @@ Public Class FakturyTests
         Next
         Assert.Equal(2, Shown.Count)
     End Sub
+
+    ''' <summary>
+    ''' A new invoice in its editor (Doklad_Faktura, as PCLDoklady opens a new invoice), two text
+    ''' items added through the editor's item list (ctlPolozkyDokladu.Add and its item dialog), saved
+    ''' with OK: the invoice holds both items and their total.
+    ''' </summary>
+    <Fact>
+    Public Sub Editor_MakesAnInvoiceOfTwoItemsThroughItsItemList()
+        Dim ID = NovaFaktura()
+        Using Frm As New IxleZa.Vydej.Doklad_Faktura(ID, False)
+            Frm.Show()
+            Application.DoEvents()
+            Dim Polozky = Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(Frm, "Synaptic_Vydej_Polozky1")
+            For Each p In {("Montáž", 2.0, 100.0), ("Doprava", 1.0, 50.0)}
+                Dialogy(Sub() Polozky.Add(Core.NETCore.Doklady.Vydane.Enums.TypPolozky.Text),
+                        Sub(Dlg)
+                            Find(Of Control)(Dlg, "TxtPolozka").Text = p.Item1
+                            Dim Ceny = Find(Of IxleZa.Vydej.ctlCeny)(Dlg, "CtlCeny1")
+                            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboSazbaDPH").Value = 1
+                            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboMJednotky").Value = 3
+                            Ceny.Mnozstvi = p.Item2
+                            Ceny.CenaMO = p.Item3
+                            Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                        End Sub)
+            Next
+            Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND Nazev_2 IN (N'Montáž', N'Doprava')", ID)))
+            Cekej(Function() Find(Of Core.IxleZaGrid)(Polozky, "Grd").Rows.Count = 2)
+            Find(Of Button)(Frm, "BtnOK").PerformClick()
+            Application.DoEvents()
+            Assert.False(Frm.Visible)
+        End Using
+        Assert.Equal(250.0, CDbl(Value("SELECT sum(Cena_Celkem_PoSleve) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID)))
+        Assert.Empty(Shown)
+    End Sub
+
+    ''' <summary>The editor keeps an invoice without items open on OK (ValidateForm): a message, nothing saved.</summary>
+    <Fact>
+    Public Sub Editor_RefusesToSaveAnInvoiceWithoutItems()
+        Dim ID = NovaFaktura()
+        Using Frm As New IxleZa.Vydej.Doklad_Faktura(ID, False)
+            Frm.Show()
+            Application.DoEvents()
+            Find(Of Control)(Frm, "TxtPoznamka").Text = "Bez položek"
+            Find(Of Button)(Frm, "BtnOK").PerformClick()
+            Application.DoEvents()
+            Assert.True(Frm.Visible)
+        End Using
+        Assert.Single(Shown)
+        Assert.Equal("", CStr(Value("SELECT isnull(Poznamka,'') FROM DOKLADY WHERE ID=@ID", ID)))
+    End Sub
+
+    ''' <summary>A new invoice of the partner, as PCLDoklady.Add creates it before opening the editor.</summary>
+    Private Function NovaFaktura() As Integer
+        Return Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.DruhDokladu = Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, .IDPartner = Partner, .IDPrijemce = Partner})
+    End Function
 End Class

@@ -952,4 +952,8 @@ Public Class IxleZaGrid
     End Function
 #End Region
 
+    ''' <summary>Nacte polozky SQL a pod ne podrizene polozky SQLChild (jejich ID_PolozkaZdroj = ID nadrizene).</summary>
+    Public Sub LoadData(ByVal SQL As String, ByVal SQLChild As String)
+        LoadDataAsyncMultiBand(SQL, SQLChild, "ID", "ID_PolozkaZdroj")
+    End Sub
 End Class
