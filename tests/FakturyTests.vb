@@ -243,11 +243,13 @@ Public Class FakturyTests
             Next
             Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND Nazev_2 IN (N'Montáž', N'Doprava')", ID)))
             Cekej(Function() Find(Of Core.IxleZaGrid)(Polozky, "Grd").Rows.Count = 2)
+            Find(Of Control)(Frm, "TxtPoznamka").Text = "Montáž u zákazníka"
             Find(Of Button)(Frm, "BtnOK").PerformClick()
             Application.DoEvents()
             Assert.False(Frm.Visible)
         End Using
         Assert.Equal(250.0, CDbl(Value("SELECT sum(Cena_Celkem_PoSleve) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID)))
+        Assert.Equal("Montáž u zákazníka", CStr(Value("SELECT Poznamka FROM DOKLADY WHERE ID=@ID", ID)))
         Assert.Empty(Shown)
     End Sub
 

@@ -92,8 +92,8 @@ Public Class Doklad
     ''' </summary>
     Public Shared Function Create(ByVal Options As CreateOptions) As Integer
         Dim Session = CurrentConnection.mdCurrent.GetCurrentSessionInfo
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Stredisko, ID_Sklad, ID_Uzivatel, ID_OriginDocument, ID_Mena_Cizi, TypCeny, Castka_Celkem, Datum_Splatnost, Datum_ZdanPlneni, Kurz2) " &
-                                 "VALUES (@Typ, @Druh, GETDATE(), @Partner, @Prijemce, @Forma, @Stredisko, @Sklad, @Uzivatel, @Origin, (SELECT ID_Mena_Cizi FROM DOKLADY WHERE ID=@Origin), @TypCeny, 0, GETDATE(), GETDATE(), 1) SELECT SCOPE_IDENTITY()", Database.Connection)
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Stredisko, ID_Sklad, ID_Uzivatel, ID_OriginDocument, ID_Mena_Cizi, TypCeny, Castka_Celkem, Datum_Splatnost, Datum_ZdanPlneni, Kurz2, UCT_Mesic, UCT_Rok, ID_Doprava) " &
+                                 "VALUES (@Typ, @Druh, GETDATE(), @Partner, @Prijemce, @Forma, @Stredisko, @Sklad, @Uzivatel, @Origin, (SELECT ID_Mena_Cizi FROM DOKLADY WHERE ID=@Origin), @TypCeny, 0, GETDATE(), GETDATE(), 1, MONTH(GETDATE()), YEAR(GETDATE()), -1) SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@Typ", CInt(Enums.Typy.Vydane))
             cm.Parameters.AddWithValue("@Druh", CInt(Options.DruhDokladu))
