@@ -4,7 +4,7 @@ Namespace Printing
 ''' <summary>Udaje skladovych stitku.</summary>
 Public Class Labels
 
-
+    ''' <summary>Pozice skupiny produktu na skladech (SKLAD_Karty_Umisteni_Dynamicke: sektor-ulice-regal-police), oddelene carkou.</summary>
     Public Shared Function GetUmisteni(ByVal IDProdukt As Integer) As String
         Dim cm As New SqlCommand("SELECT p.Sektor, p.Ulice, p.Regal, p.Police FROM SKLAD_Karty_Umisteni_Dynamicke u INNER JOIN SKLAD_CIS_Pozice p ON p.ID=u.ID_Pozice WHERE u.ID_Skupina=@ID AND isnull(u.IsDeleted,0)=0", Global.Core.NETCore.Database.Connection)
         Dim l As New List(Of String)
