@@ -18,7 +18,7 @@ Partial Public Class Doprava
         End Try
     End Function
 
-    Private Shared Function Cislo(ByVal Sloupec As String, ByVal IDDoprava As Integer, ByVal Vychozi As Integer) As Integer
+    Friend Shared Function Cislo(ByVal Sloupec As String, ByVal IDDoprava As Integer, ByVal Vychozi As Integer) As Integer
         Dim v As Object = Udaj("DOPRAVA_CIS_SeznamDoprav", Sloupec, IDDoprava)
         If v Is Nothing OrElse IsDBNull(v) Then Return Vychozi
         Return CInt(Val(v & ""))
