@@ -98,12 +98,12 @@ Public Class H_Tisk_Doklady
                     Case False
                         Printing.UI.GetList_AvailableDocs2(4, CboDokument, _
                                                            Documents.Settings.Printing.IDBaseReport(Doklady.Vydane.Enums.VychoziTiskopisy.Faktura), _
-                                                           Partneri.Partner.DefaultPrintReportForGroup(Doklady.Vydane.Doklad.IDOdberatel(FirstID), Partneri.Partner.DefaultReportGroup.Faktura))
+                                                           NETCore.Partneri.Partner.DefaultPrintReportForGroup(Doklady.Vydane.Doklad.IDOdberatel(FirstID), NETCore.Partneri.Partner.DefaultReportGroup.Faktura))
                     ' i is True, so this branch handles foreign documents.
                     Case i
                         Printing.UI.GetList_AvailableDocs2(4, CboDokument, _
                                                            Documents.Settings.Printing.IDBaseReport(Doklady.Vydane.Enums.VychoziTiskopisy.FakturaZahraniční), _
-                                                           Partneri.Partner.DefaultPrintReportForGroup(Doklady.Vydane.Doklad.IDOdberatel(FirstID), Partneri.Partner.DefaultReportGroup.Faktura))
+                                                           NETCore.Partneri.Partner.DefaultPrintReportForGroup(Doklady.Vydane.Doklad.IDOdberatel(FirstID), NETCore.Partneri.Partner.DefaultReportGroup.Faktura))
 
                 End Select
 
@@ -114,7 +114,7 @@ Public Class H_Tisk_Doklady
 
                 Printing.UI.GetList_AvailableDocs2(11, CboDokument, _
                                                    Documents.Settings.Printing.IDBaseReport(Doklady.Vydane.Enums.VychoziTiskopisy.NabidkaNaSluzby), _
-                                                   Partneri.Partner.DefaultPrintReportForGroup(Doklady.Vydane.Doklad.IDOdberatel(FirstID), Partneri.Partner.DefaultReportGroup.Nabidky))
+                                                   NETCore.Partneri.Partner.DefaultPrintReportForGroup(Doklady.Vydane.Doklad.IDOdberatel(FirstID), NETCore.Partneri.Partner.DefaultReportGroup.Nabidky))
 
             Case Else ' Výchozí nastavení
 
@@ -124,7 +124,7 @@ Public Class H_Tisk_Doklady
 
                     Case False
                         Printing.UI.GetList_AvailableDocs2(3, CboDokument, Documents.Settings.Printing.IDBaseReport(Doklady.Vydane.Enums.VychoziTiskopisy.Vydejka), _
-                                                           Partneri.Partner.DefaultPrintReportForGroup(Doklady.Vydane.Doklad.IDOdberatel(FirstID), Partneri.Partner.DefaultReportGroup.Vydejka))
+                                                           NETCore.Partneri.Partner.DefaultPrintReportForGroup(Doklady.Vydane.Doklad.IDOdberatel(FirstID), NETCore.Partneri.Partner.DefaultReportGroup.Vydejka))
 
                     Case i
 
@@ -157,7 +157,7 @@ Public Class H_Tisk_Doklady
             ' BtnNahled turns the key back into an ID with Val.
             Dim itmVydejka As UltraListViewItem = lstVydejky.Items.Add(ID, Doklady.Vydane.Doklad.CisloDokladu(ID))
             itmVydejka.SubItems("Datum").Value = Doklady.Vydane.Doklad.Datum(ID)
-            itmVydejka.SubItems("Odberatel").Value = Partneri.Partner.Nazev(Doklady.Vydane.Doklad.IDOdberatel(ID))
+            itmVydejka.SubItems("Odberatel").Value = NETCore.Partneri.Partner.Nazev(Doklady.Vydane.Doklad.IDOdberatel(ID))
             itmVydejka.SubItems("Stav").Value = "Připraveno"
         Next
 
@@ -318,8 +318,8 @@ Public Class H_Tisk_Doklady
         Dim t As String
         For Each t In att.ToString.Split(";"c)
             Try
-                If IO.File.Exists(t) Then
-                    IO.File.Delete(t)
+                If System.IO.File.Exists(t) Then
+                    System.IO.File.Delete(t)
                 End If
             Catch
 

@@ -355,7 +355,7 @@ WHERE			DOKLADY.ID_TypDokladu = 2
 
         Catch ex As Exception
             ' On failure the error is reported and the grid is not reloaded.
-            HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
 
 

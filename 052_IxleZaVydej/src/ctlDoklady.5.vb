@@ -204,7 +204,7 @@ Partial Public Class ctlDoklady
 
                         ' PuvodniOdberatel and PuvodniPrijemce hold the contact and recipient
                         ' picked in the dialog, not the ones the documents had before.
-                        StatOdberateleZadaneho = Partneri.Partner.IDCountry(frm.AX_Zakaznik1.IDKontakt)
+                        StatOdberateleZadaneho = NETCore.Partneri.Partner.IDCountry(frm.AX_Zakaznik1.IDKontakt)
 
                         PuvodniOdberatel = frm.AX_Zakaznik1.IDKontakt
 
@@ -216,11 +216,11 @@ Partial Public Class ctlDoklady
                         ' country differs from the chosen customer's, or if the chosen customer
                         ' has delivery notes blocked and the row's ID_FormaUhrady is 2.
                         For i As Integer = 0 To Grd.Selected.Rows.Count - 1
-                            If Not StatOdberateleZadaneho = Partneri.Partner.IDCountry(CInt(Grd.Selected.Rows(i).Cells("ID_Kontakt").Value)) Then
+                            If Not StatOdberateleZadaneho = NETCore.Partneri.Partner.IDCountry(CInt(Grd.Selected.Rows(i).Cells("ID_Kontakt").Value)) Then
                                 Ixleza.Controls.UI.MsgboxTranslated("Lze změnit pouze odběratele se stejným státem.", MsgBoxStyle.Information, Nothing, "")
 
                                 Exit Sub
-                            ElseIf Partneri.Partner.BlokovatDodaciListy(frm.AX_Zakaznik1.IDKontakt) And Grd.Selected.Rows(i).Cells("ID_FormaUhrady").Value = 2 Then
+                            ElseIf NETCore.Partneri.Partner.BlokovatDodaciListy(frm.AX_Zakaznik1.IDKontakt) And Grd.Selected.Rows(i).Cells("ID_FormaUhrady").Value = 2 Then
                                 Ixleza.Controls.UI.MsgboxTranslated("Zákazník má blokován výdej na dodací list nebo převodním příkazem protože má překročen kredit. Zákazníkovi je možné vystavit pouze doklad za hotové (paragon, faktura za hotové).", MsgBoxStyle.Information, Nothing, "")
 
                                 Exit Sub

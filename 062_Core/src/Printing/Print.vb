@@ -145,6 +145,8 @@ Public Module Print
         Doklad = 1
         Vydejka = 2
         Vydejky = 2
+        ''' <summary>Polozky dokladu bez kontroly existence souboru (052 hromadny tisk, priloha e-mailu).</summary>
+        NotCheckExist = qryItems
     End Enum
 
     ''' <summary>

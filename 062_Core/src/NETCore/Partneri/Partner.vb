@@ -740,6 +740,10 @@ Public Class Partner
         DeliveryNotes = Vydejky
         ''' <summary>Dodaci listy - vydejky, jak je tiskne 052 (Tisk_Vydejka).</summary>
         DodacíListyVýdejky = 7
+        ''' <summary>Skupiny, jak je jmenuje hromadny tisk dokladu (052 H_Tisk_Doklady); nabidky maji vlastni sloupec.</summary>
+        Faktura = Faktury
+        Vydejka = Vydejky
+        Nabidky = 50
     End Enum
 
     Public Shared Property DefaultPrintReportForGroup(ByVal ID As Integer, ByVal Group As DefaultReportGroup) As Integer

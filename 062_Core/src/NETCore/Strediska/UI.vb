@@ -42,5 +42,20 @@ Public Class UI
         Return Result
     End Function
 
+    ''' <summary>
+    ''' Vyber strediska v dialogu (predvybrane IDStredisko); vraci ID vybraneho strediska, nebo -1,
+    ''' kdyz uzivatel volbu zrusi.
+    ''' </summary>
+    Public Shared Function GetList(ByVal IDStredisko As Integer) As Integer
+        Using frm As New Form With {.Text = "Středisko", .Size = New Size(360, 110), .StartPosition = FormStartPosition.CenterParent}
+            Dim Cbo As New Infragistics.Win.UltraWinEditors.UltraComboEditor With {.Name = "CboStredisko", .Dock = DockStyle.Top}
+            Dim btnOK As New Button With {.Name = "BtnOK", .Text = "OK", .Dock = DockStyle.Bottom, .DialogResult = DialogResult.OK}
+            frm.Controls.Add(Cbo) : frm.Controls.Add(btnOK) : frm.AcceptButton = btnOK
+            FillListOfStrediska(Cbo, IDStredisko)
+            If frm.ShowDialog <> DialogResult.OK OrElse Cbo.Value Is Nothing Then Return -1
+            Return CInt(Cbo.Value)
+        End Using
+    End Function
+
 End Class
 End Namespace

@@ -56,5 +56,7 @@ Public Enum AttachDocType
     P_Prijmout = Dokument
     ''' <summary>Objednavka u dodavatele (053).</summary>
     IO_Suppliers = 30
+    ''' <summary>Prilohy vydaneho dokladu v seznamu vydanych dokladu (052), tytez jako v jeho editoru.</summary>
+    VydejkaDoDoklady = Dokument
 End Enum
 End Namespace

@@ -60,6 +60,9 @@ Namespace NETCore.Doklady.Vydane.Enums
         VydanaFaktura = 1
         DobropisPrijmovy = 6
         DobropisVydajovy = 8
+        ''' <summary>Doklad bez druhu (052 hromadny tisk H_Tisk_Doklady) a nabidka, jak je tiskne hromadny tisk.</summary>
+        NeniDefinovano = Nedefinovan
+        Nabidky = 50
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
@@ -90,6 +93,9 @@ Namespace NETCore.Doklady.Vydane.Enums
         ''' <summary>Ceny faktury z vydejek: nakupni (bezne) nebo vlastni (rucne zadane).</summary>
         NakupniCeny = 0
         VlastniCeny = 2
+        ''' <summary>Zahranicni vydejka: ceny v cizi mene, nebo bez DPH (052 hromadny tisk).</summary>
+        Mena = 50
+        Ceny_Bez_DPH = bezDani
     End Enum
 
     Public Enum VychoziTiskopisy
@@ -113,6 +119,13 @@ Namespace NETCore.Doklady.Vydane.Enums
         ZalohovaFakturaVydana = 32
         Fanout = 33
         FanoutZF = 34
+        ''' <summary>Tiskopisy hromadneho tisku dokladu (052 H_Tisk_Doklady).</summary>
+        Faktura = tiskFaktura
+        FakturaZahraniční = 50
+        NabidkaNaSluzby = 51
+        Vydejka = VydejkaDodaciList
+        VydejkaZahranicni = VydejkaAN
+        VydejkaBezDPH = 52
     End Enum
 
     ''' <summary>Ceny dokladu (DOKLADY.TypCeny): s dani nebo bez dane.</summary>

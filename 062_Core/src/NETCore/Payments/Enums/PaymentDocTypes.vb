@@ -18,5 +18,7 @@ Public Enum PaymentDocTypes
     Dorovnani = 4
     ''' <summary>Zapocet (DOKLADY_Zapocty).</summary>
     Zapocet = 5
+    ''' <summary>Uhrada vydaneho dokladu ze seznamu vydanych dokladu (052 hromadna uhrada).</summary>
+    DocVydej = Prijem
 End Enum
 End Namespace
