@@ -3,8 +3,9 @@ Namespace NETCore.Doklady.Importy
 ''' <summary>
 ''' Import pohledavek (vydane faktury, 052 seznam vydanych dokladu) nebo zavazku (prijate faktury,
 ''' 009 seznam prijatych dokladu) z jineho informacniho systemu: textovy soubor, na kazdem radku
-''' oddelene strednikem cislo dokladu; ICO partnera; datum; datum splatnosti; castka. Radek
-''' s neznamym partnerem nebo necitelnymi udaji se preskoci a vypise. OK = aspon jeden doklad.
+''' oddelene strednikem cislo dokladu; ICO partnera; datum a datum splatnosti (d.M.yyyy); castka
+''' (desetinna carka nebo tecka). Radek s neznamym partnerem nebo necitelnymi udaji se preskoci a
+''' vypise; dialog se zavre s OK, jen kdyz se importovaly vsechny radky.
 ''' </summary>
 Public Class ImportZavazekPohledavka
     Inherits Form
@@ -49,8 +50,9 @@ Public Class ImportZavazekPohledavka
     ''' <summary>Zalozi doklad z udaju radku; vraci popis chyby, nebo "".</summary>
     Private Function Importovat(ByVal Udaje As String()) As String
         Dim Datum, Splatnost As Date, Castka As Double
-        If Udaje.Length < 5 OrElse Not Date.TryParse(Udaje(2), Datum) OrElse Not Date.TryParse(Udaje(3), Splatnost) OrElse
-           Not Double.TryParse(Trim(Udaje(4)), Castka) Then Return "neúplný řádek"
+        Dim Cz As New Globalization.CultureInfo("cs-CZ")
+        If Udaje.Length < 5 OrElse Not Date.TryParse(Udaje(2), Cz, Globalization.DateTimeStyles.None, Datum) OrElse Not Date.TryParse(Udaje(3), Cz, Globalization.DateTimeStyles.None, Splatnost) OrElse
+           Not Double.TryParse(Trim(Udaje(4)).Replace(",", "."), Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, Castka) Then Return "neúplný řádek"
         Dim cm As New SqlCommand("SELECT min(ID) FROM SYSTEM_Kontakty WHERE ICO=@ICO", Database.Connection)
         Dim IDPartner As Integer
         Try

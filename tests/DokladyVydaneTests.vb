@@ -1,0 +1,211 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' 052 Vydej, VYDANE_DOKL_SEZNAM, the issued-document list (Seznam_Doklady, ctlDoklady), on the SQL
+''' Server stand-in: an invoice of two items found in the list, printed with the bulk print
+''' (H_Tisk_Doklady, the print server's queue), paid and cancelled by a storno document from the
+''' list's tools, and the rules these tools keep.
+''' </summary>
+<Collection("Start")>
+Public Class DokladyVydaneTests
+    Implements IDisposable
+
+    Private ReadOnly Partner As Integer
+    Private ReadOnly Shown As New List(Of String)
+    Private ReadOnly Watch As New Timer With {.Interval = 100}
+    Private Report As Integer = -1
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        Core.CoreProperties.CoreInfo.State = Core.Enums.SystemState.AP_WORKING
+        Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Mena) VALUES (N'Odběratel seznam 052', 0, 1); SELECT SCOPE_IDENTITY()"))
+        ' A message box is noted and answered Yes (or closed), so no test waits on it.
+        AddHandler Watch.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).ToList
+                                       Shown.Add(f.Text)
+                                       f.DialogResult = DialogResult.Yes
+                                       f.Close()
+                                   Next
+                               End Sub
+        Watch.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Watch.Dispose()
+        Dim Doklady As String = "(SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")"
+        Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt=" & Partner)
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID=" & Partner)
+        Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", Report)
+    End Sub
+
+    ''' <summary>An invoice of the partner numbered Cislo, two goods items (2 x 100 and 1 x 50), its total recalculated.</summary>
+    Private Function Faktura(Cislo As String) As Integer
+        Dim ID = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.IDPartner = Partner, .IDPrijemce = Partner})
+        Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        For Each p In {(2.0, 100.0), (1.0, 50.0)}
+            Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(Session, ID, -1, -1, -1, p.Item1, "", 0, p.Item2, p.Item2, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+        Next
+        Core.NETCore.Doklady.Vydane.Doklad.PrepocetDokladu(ID)
+        Value("UPDATE DOKLADY SET Cislo_Dokladu=N'" & Cislo & "', Adresa_ODB_Nazev=N'Odběratel seznam 052' WHERE ID=@ID", ID)
+        Return ID
+    End Function
+
+    ''' <summary>Opens VYDANE_DOKL_SEZNAM as 020's MainForm.RunModuleInternal does (right 94, Seznam_Doklady).</summary>
+    Private Shared Function Seznam() As Form
+        Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(94))
+        Dim F As New IxleZa.Vydej.Seznam_Doklady
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    ''' <summary>Searches the list for Cislo (the caption's search box) and selects the one row it finds.</summary>
+    Private Shared Function Najit(F As Form, Cislo As String) As UltraGridRow
+        Dim Caption = Find(Of Core.IxlezaCaption)(F, "IxlezaCaption1")
+        Find(Of Control)(Caption, "TxtSearch").Text = Cislo
+        Klik(Find(Of Control)(Caption, "BtnSearch"))
+        Dim Grd = Find(Of Core.IxleZaGrid)(F, "Grd")
+        Cekej(Function() Grd.Rows.Count = 1 AndAlso CStr(Grd.Rows(0).Cells("Cislo_Dokladu").Value) = Cislo)
+        Grd.Rows(0).Selected = True
+        Application.DoEvents()
+        Return Grd.Rows(0)
+    End Function
+
+    ''' <summary>Clicks the list's tool Key as the toolbar does.</summary>
+    Private Shared Sub Nastroj(F As Form, Key As String)
+        Dim Ctl = Find(Of IxleZa.Vydej.ctlDoklady)(F, "Vydej_Seznam_Doklady1")
+        Dim Bar = DirectCast(Ctl.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+        GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The list shows the invoice found by its number with its customer, total and what is left to pay.</summary>
+    <Fact>
+    Public Sub VYDANE_DOKL_SEZNAM_FindsTheInvoice()
+        Dim ID = Faktura("T052E-1")
+        Using F = Seznam()
+            Dim R = Najit(F, "T052E-1")
+            Assert.Equal(ID, CInt(R.Cells("ID").Value))
+            Assert.Equal("Odběratel seznam 052", CStr(R.Cells("Nazev_Firmy").Value))
+            Assert.Equal(250.0, CDbl(R.Cells("Castka").Value))
+            Assert.Equal(250.0, CDbl(R.Cells("Zbyva_Uhradit").Value))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' HromadnyTisk: the selected invoice goes to the bulk print (H_Tisk_Doklady), which queues it
+    ''' on the print server in the chosen form of print group 4 and marks it printed.
+    ''' </summary>
+    <Fact>
+    Public Sub HromadnyTisk_PrintsTheInvoice()
+        Dim ID = Faktura("T052E-2")
+        Report = CInt(Value("INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies) VALUES (4, N'Faktura seznam 052', 0, 1); SELECT SCOPE_IDENTITY()"))
+        Using F = Seznam()
+            Najit(F, "T052E-2")
+            Nastroj(F, "HromadnyTisk")
+            Using Tisk = Application.OpenForms.OfType(Of IxleZa.Vydej.H_Tisk_Doklady).Single
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboDokument").Value = Report
+                Klik(Find(Of Control)(Tisk, "BtnTisk"))
+                Cekej(Function() Core.NETCore.Doklady.Vydane.Doklad.Tisknuto(ID))
+            End Using
+        End Using
+        Assert.Equal(CStr(ID), CStr(Value("SELECT ReportQry FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID", Report)))
+        Assert.Empty(Shown)
+    End Sub
+
+    ''' <summary>The bulk print refuses a cancelled document with a message and opens nothing.</summary>
+    <Fact>
+    Public Sub HromadnyTisk_RefusesACancelledDocument()
+        Dim ID = Faktura("T052E-3")
+        Value("UPDATE DOKLADY SET Je_Storno=1 WHERE ID=@ID", ID)
+        Using F = Seznam()
+            Najit(F, "T052E-3")
+            Nastroj(F, "HromadnyTisk")
+            Cekej(Function() Shown.Count = 1)
+            Assert.Empty(Application.OpenForms.OfType(Of IxleZa.Vydej.H_Tisk_Doklady))
+        End Using
+    End Sub
+
+    ''' <summary>Uhradit pays what is left of the selected invoice; the list then shows it paid.</summary>
+    <Fact>
+    Public Sub Uhradit_PaysTheInvoice()
+        Dim ID = Faktura("T052E-4")
+        Value("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka, Castka_Cizi) VALUES (@ID, getdate(), 100, 100)", ID)
+        Using F = Seznam()
+            Najit(F, "T052E-4")
+            Nastroj(F, "Uhradit")
+            Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(ID).Uhrada)
+            Assert.Equal(0.0, CDbl(Najit(F, "T052E-4").Cells("Zbyva_Uhradit").Value))
+        End Using
+        Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Uhrady WHERE ID_Doklad=@ID", ID)))
+    End Sub
+
+    ''' <summary>
+    ''' CreateStornoDoklad: the invoice gets a storno document of its kind with its items negated,
+    ''' which the list then shows.
+    ''' </summary>
+    <Fact>
+    Public Sub CreateStornoDoklad_CancelsTheInvoiceWithANegativeCopy()
+        Dim ID = Faktura("T052E-5")
+        Using F = Seznam()
+            Najit(F, "T052E-5")
+            Nastroj(F, "CreateStornoDoklad")
+        End Using
+        Dim Storno = CInt(Value("SELECT max(ID) FROM DOKLADY WHERE StornoDoklad=@ID", ID))
+        Assert.True(Storno > ID)
+        Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID=@ID", Storno)))
+        Assert.Equal(-250.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", Storno)))
+        Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND Mnozstvi_Vydej<0", Storno)))
+    End Sub
+
+    ''' <summary>Delete removes an unpaid invoice after the question, and refuses a paid one with a message.</summary>
+    <Fact>
+    Public Sub Delete_RemovesAnUnpaidInvoiceOnly()
+        Dim Nezaplacena = Faktura("T052E-6")
+        Dim Zaplacena = Faktura("T052E-7")
+        Value("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka, Castka_Cizi) VALUES (@ID, getdate(), 10, 10)", Zaplacena)
+        Using F = Seznam()
+            For Each c In {"T052E-6", "T052E-7"}
+                Najit(F, c)
+                Nastroj(F, "Delete")
+            Next
+        End Using
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID=@ID", Nezaplacena)))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", Nezaplacena)))
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID=@ID", Zaplacena)))
+        Assert.Equal(2, Shown.Count)
+    End Sub
+    ''' <summary>
+    ''' ImportPohledavekMimoIS: receivables from another system's file become issued invoices of the
+    ''' partner found by its ICO; a row of an unknown partner is skipped and listed, so the dialog stays open.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportPohledavekMimoIS_ImportsTheRowsOfKnownPartners()
+        Value("UPDATE SYSTEM_Kontakty SET ICO=N'T052E99' WHERE ID=@ID", Partner)
+        Dim Soubor = IO.Path.GetTempFileName
+        IO.File.WriteAllLines(Soubor, {"T052E-IMP1;T052E99;1.11.2026;15.11.2026;1200.50", "T052E-IMP2;NEZNAMY;1.11.2026;15.11.2026;99"})
+        Dim Seznam As New List(Of String)
+        Using F = Me.Seznam()
+            Dialogy(Sub() Nastroj(F, "ImportPohledavekMimoIS"),
+                    Sub(Dlg)
+                        Find(Of Control)(Dlg, "TxtSoubor").Text = Soubor
+                        Find(Of Button)(Dlg, "BtnImport").PerformClick()
+                        Seznam.AddRange(Find(Of ListBox)(Dlg, "LstVysledek").Items.Cast(Of String))
+                        Dlg.Close()
+                    End Sub)
+        End Using
+        IO.File.Delete(Soubor)
+        Assert.Equal(1200.5, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu=N'T052E-IMP1' AND ID_TypDokladu=2", Partner)))
+        Assert.Equal(New Date(2026, 11, 15), CDate(Value("SELECT Datum_Splatnost FROM DOKLADY WHERE Cislo_Dokladu=N'T052E-IMP1'")))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE Cislo_Dokladu=N'T052E-IMP2'")))
+        Assert.Equal(2, Seznam.Count)
+        Assert.StartsWith("T052E-IMP2", Seznam(0))
+    End Sub
+End Class
