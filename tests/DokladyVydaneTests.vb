@@ -208,4 +208,23 @@ Public Class DokladyVydaneTests
         Assert.Equal(2, Seznam.Count)
         Assert.StartsWith("T052E-IMP2", Seznam(0))
     End Sub
+    ''' <summary>
+    ''' CreatePenaltyInvoice: an invoice 10 days overdue with 250 unpaid gets a penalty invoice of the
+    ''' same customer, 0.05 % of the debt a day; one not yet due gets none.
+    ''' </summary>
+    <Fact>
+    Public Sub CreatePenaltyInvoice_ChargesTheDaysOverdue()
+        Dim Po = Faktura("T052E-8")
+        Dim Pred = Faktura("T052E-9")
+        Value("UPDATE DOKLADY SET Datum_Splatnost=dateadd(day, -10, getdate()) WHERE ID=@ID", Po)
+        Value("UPDATE DOKLADY SET Datum_Splatnost=dateadd(day, 5, getdate()) WHERE ID=@ID", Pred)
+        Using F = Seznam()
+            For Each c In {"T052E-8", "T052E-9"}
+                Najit(F, c)
+                Nastroj(F, "CreatePenaltyInvoice")
+            Next
+        End Using
+        Assert.Equal(1.25, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID_OriginDocument=@ID AND ID_DruhDokladu=1", Po)))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID_OriginDocument=@ID", Pred)))
+    End Sub
 End Class

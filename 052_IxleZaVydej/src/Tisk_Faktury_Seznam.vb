@@ -1,7 +1,8 @@
 Imports System.Data.SqlClient
 ''' <summary>
 ''' Seznam dosud netistenych vydanych faktur (nestornovanych), z nehoz se oznacene tisknou
-''' hromadnym tiskem (H_Tisk_Doklady).
+''' hromadnym tiskem (H_Tisk_Doklady). Otevira ji pripad "Print" seznamu vydanych dokladu
+''' (ctlDoklady), jehoz klic nema zadny nastroj panelu.
 ''' </summary>
 Public Class Tisk_Faktury_Seznam
     Inherits Form

@@ -51,9 +51,9 @@ Partial Public Class Doklad
     ''' </summary>
     Public Shared Function CreatePenaltyInvoice(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal JenPoSplatnosti As Boolean) As Integer
         Dim Dluh As Double = UniversalController.Castka(ID).Castka_ZbyvaUhradit
-        Dim Dni As Integer = CInt(DateDiff(DateInterval.Day, CDate(Sloupec(ID, "Datum_Splatnost", Today)), Today))
+        Dim Dni As Integer = (Today - CDate(Sloupec(ID, "Datum_Splatnost", Today)).Date).Days
         If JenPoSplatnosti AndAlso (Dluh <= 0 OrElse Dni <= 0) Then Return -1
-        Dim Castka As Double = Math.Round(Dluh * Math.Max(Dni, 0) * SazbaPenale, 2)
+        Dim Castka As Double = Math.Round(Dluh * Math.Max(Dni, 0) * SazbaPenale, 2, MidpointRounding.AwayFromZero)
         Dim IDPartner As Integer = CInt(Val(Sloupec(ID, "ID_Kontakt", -1) & ""))
         Dim NoveID As Integer = Create(New CreateOptions With {.DruhDokladu = Enums.Druhy.Faktura, .IDPartner = IDPartner, .IDPrijemce = CInt(Val(Sloupec(ID, "ID_Prijemce", IDPartner) & "")), .IDOriginDocument = ID})
         Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_DruhPohybu, Nazev_2, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve) VALUES (@ID, @Typ, 2, @Nazev, 1, @Castka, @Castka, @Castka)", Database.Connection)
