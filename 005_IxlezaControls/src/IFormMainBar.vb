@@ -924,6 +924,8 @@ Public Class IFormMainBar
         ' 008's import designers: no preset range.
         Normal = 0
         StartCurrentMonth = CurrentMonth
+        ' Novy vydany doklad (052 frmAddDoklad): posledni rok, jako Month a Week.
+        Year = LastYear
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

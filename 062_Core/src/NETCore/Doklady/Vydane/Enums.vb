@@ -63,6 +63,8 @@ Namespace NETCore.Doklady.Vydane.Enums
         ''' <summary>Doklad bez druhu (052 hromadny tisk H_Tisk_Doklady) a nabidka, jak je tiskne hromadny tisk.</summary>
         NeniDefinovano = Nedefinovan
         Nabidky = 50
+        ''' <summary>Faktura za body bonusoveho programu (052 frmAddDoklad, Doklad_Faktura_Za_Body).</summary>
+        FakturaZaBody = 51
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
