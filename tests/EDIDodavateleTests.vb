@@ -33,6 +33,14 @@ Public Class EDIDodavateleTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each F In Application.OpenForms.OfType(Of Ixleza.Controls.IForm).ToList
+            F.Dispose()
+        Next
+        Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka IN (SELECT ID FROM OBJEDNAVKY WHERE ID_Kontakt=@ID)", Supplier)
+        Value("DELETE FROM OBJEDNAVKY WHERE ID_Kontakt=@ID", Supplier)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka IN (SELECT ID FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID)", Supplier)
+        Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", Supplier)
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt=@ID", Product)
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID)", Supplier)
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt=@ID", Supplier)
@@ -46,7 +54,7 @@ Public Class EDIDodavateleTests
 #Region "Helpers"
     ''' <summary>The services' ports follow the run's database port, so runs in several checkouts do not share one.</summary>
     Private Shared Function Port(n As Integer) As Integer
-        Return CInt(If(Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT"), "14330")) + 1000 + n
+        Return CInt(If(Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT"), "14330")) + 1000 + n * 10
     End Function
 
     ' Each service answers on one port for the whole run; a test hands it its own store.
@@ -249,5 +257,124 @@ Public Class EDIDodavateleTests
         Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIFA'", Supplier)))
         Assert.Equal(8, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIDB'", Supplier)))
     End Sub
+
+#Region "PCL: sending an order, the EDI automater"
+    ''' <summary>
+    ''' A supplier order (053) of our product under the supplier's codes, 4 pcs each, for a GALLENEX
+    ''' supplier whose service settings allow its stock 3 (delivery by 23:59); the supplier has 10 of
+    ''' SUP-100 there and 99 in stock 5. Opens the send form as 053's order editor does
+    ''' (EDIOnline.OnlineExportOrder, with PCL as MapClasses hands it in).
+    ''' </summary>
+    Private Function OpenSendForm(ParamArray Codes As String()) As Tuple(Of IxleZa.EDI.frmOdeslatObjednavky, Integer)
+        GallenexWS.Server.Start(GallenexPort, Store)
+        Environment.SetEnvironmentVariable("IXLEZA_GALLENEX_URL", "http://127.0.0.1:" & GallenexPort & "/")
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak6;heslo6;EDIONLINE zákazník")
+        File.WriteAllText(Path.Combine(Store, "sklad.txt"), "3;SUP-100;10" & vbLf & "5;SUP-100;99")
+        Value("UPDATE SYSTEM_Kontakty SET EDISupplierWSType=5 WHERE ID=@ID", Supplier)
+        Configuration("<Configuration GallenexLogin=""zak6"" GallenexPassword=""heslo6""><Stock StockID=""3"" Poradi=""1"" Rozvoz=""2"" Cas=""23:59""/></Configuration>")(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko)
+        Dim Order = CInt(Value("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, ID_Kontakt, Cislo_Objednavky) VALUES (2, getdate(), @ID, N'EDIONLINE-OBJ'); SELECT SCOPE_IDENTITY()", Supplier))
+        For Each c In Codes
+            Value("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, Cizi_Kod, Mnozstvi) VALUES (@ID, " & Product & ", N'" & c & "', 4)", Order)
+        Next
+        Core.NETCore.EDI.EDIOnline.SetNew(IxleZa.EDI.PCL.GetInterface)
+        Dim Parent As New Ixleza.Controls.IForm
+        Parent.Show()
+        Core.NETCore.EDI.EDIOnline.GetInterface.OnlineExportOrder(Parent, Order, Supplier)
+        Return Tuple.Create(Application.OpenForms.OfType(Of IxleZa.EDI.frmOdeslatObjednavky).Last, Order)
+    End Function
+
+    ''' <summary>Clicks the send or check button and waits (the form's workers report on the window's thread) until Done.</summary>
+    Private Shared Function Run(F As IxleZa.EDI.frmOdeslatObjednavky, Button As String, Done As Func(Of Boolean)) As String
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext)
+        Find(Of Ixleza.Controls.IStandardButton)(F, Button).PerformClick()
+        Dim Till = Now.AddSeconds(30)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop Until Done() OrElse Now > Till
+        Return Find(Of Control)(F, "txtResult").Text
+    End Function
+
+    ''' <summary>
+    ''' OBJED_DODAV's EDI send: the order goes to the supplier's service from the chosen stock; the
+    ''' service takes it (its stock drops), the order is marked sent and its item locked as ordered.
+    ''' </summary>
+    <Fact>
+    Public Sub SendForm_SendsTheSupplierOrderToTheSuppliersService()
+        Dim S = OpenSendForm("SUP-100")
+        Using F = S.Item1
+            Assert.Contains("Odeslání úspěšné", Run(F, "btnGetEdiOnline", Function() F.Finished))
+        End Using
+        Dim Taken = Directory.GetFiles(Path.Combine(Store, "objednavky")).Single
+        Dim Lines = CType(New XmlSerializer(GetType(Core.wsGallenex2.orderDef2())).Deserialize(New StringReader(File.ReadAllText(Taken))), Core.wsGallenex2.orderDef2())
+        Assert.Equal({"3 SUP-100 4"}, Lines.Select(Function(l) l.wareId & " " & l.article & " " & l.quantity))
+        Assert.Contains("3;SUP-100;6", File.ReadAllLines(Path.Combine(Store, "sklad.txt")))
+        Assert.Equal("1 1", CStr(Value("SELECT cast(Je_Odeslano as varchar) + ' ' + cast(EDISent as varchar) FROM OBJEDNAVKY WHERE ID=@ID", S.Item2)))
+        Assert.Equal("1 4", CStr(Value("SELECT cast(EDILocked as varchar) + ' ' + cast(cast(Objednano as int) as varchar) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", S.Item2)))
+    End Sub
+
+    ''' <summary>
+    ''' The availability check (OnlineWSController against the supplier's service) counts only the
+    ''' chosen stock: SUP-100 is confirmed from stock 3's 10 pcs (not the 99 of stock 5, which the
+    ''' settings do not allow); SUP-999, which the supplier does not keep, is not found. A check
+    ''' sends nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub SendForm_ChecksAvailabilityAtTheChosenStock()
+        Dim S = OpenSendForm("SUP-100", "SUP-999")
+        Using F = S.Item1
+            Dim List = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(F, "lstItems")
+            Run(F, "btnVerifyOnline", Function() List.Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).All(Function(i) i.SubItems("stav").Value & "" <> ""))
+            Dim Rows = List.Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).OrderBy(Function(i) CInt(i.Key)).Select(Function(i) i.SubItems("stav").Value & "|" & i.SubItems("potvrzeno").Value).ToList
+            Assert.Equal({"V pořádku|4.00", "Položka nenalezena|"}, Rows)
+        End Using
+        Assert.Equal("10 0", CStr(Value("SELECT cast(max(EDI_QTY_Primary) as varchar) + ' ' + cast(min(EDI_QTY_Primary) as varchar) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", S.Item2)))
+        Assert.False(Directory.Exists(Path.Combine(Store, "objednavky")))
+    End Sub
+
+    ''' <summary>The EDI automater's delivery-note pass for a Polcar supplier (IEDI.EDIAutomatedImport, PCL as the program hands it in) over the service's shipping note with these part numbers.</summary>
+    Private Function Automate(Behaviour As Core.NETCore.EDI.EDIAutomaterErrBehavior, ParamArray Parts As String()) As Boolean
+        PolcarWS.Server.Start(PolcarPort, Store)
+        Environment.SetEnvironmentVariable("IXLEZA_POLCAR_URL", "http://127.0.0.1:" & PolcarPort & "/")
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak7;heslo7;D1;C78")
+        Value("UPDATE SYSTEM_Kontakty SET EDISupplierWSType=4, EDIAvailability=1 WHERE ID=@ID", Supplier)
+        Dim Centre = Core.NETCore.Strediska.UI.BranchList.First
+        Value("DELETE FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID", Supplier)
+        Configuration("<Configuration PolcarLogin=""zak7"" PolcarPassword=""heslo7"" PolcarWZDistributorCode=""D1"" PolcarWZCustomerNumber=""C78"" PolcarWZLanguageID=""1"" PolcarWZShippingAddressCode=""A1""/>")(Centre)
+        Save("wz/C78_1.xml", New Core.wsPolcarEcarOrderService.ShippingNote With {.ShippingNoteNumber = "EDIONLINE-AUTO", .ReleaseDate = Date.Today, .Completed = True, .AddressSymbol = "A1",
+             .ShippingNoteItems = Parts.Select(Function(p) New Core.wsPolcarEcarOrderService.ShippingNoteItem With {.PartNumber = p, .Price = 50, .QuantityOrdered = 2, .QuantityCollected = 2}).ToArray})
+        Core.NETCore.EDI.EDIOnline.SetNew(IxleZa.EDI.PCL.GetInterface)
+        Return Core.NETCore.EDI.EDIOnline.GetInterface.EDIAutomatedImport(Supplier, New Core.NETCore.EDI.EDIAutomaterConfiguration With {
+            .iGetDeliveryNotes = True, .iAutoCommit = True, .iDaysBack = 1, .IDStredisko = Centre, .ErrorBehavior = Behaviour})
+    End Function
+
+    ''' <summary>How many items of the received delivery note went on stock, and whether it is locked.</summary>
+    Private Function Received() As String
+        Return CStr(Value("SELECT cast((SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=D.ID AND ID_Prijemka>0) as varchar) + ' ' + cast(isnull(D.Uzamceno,0) as varchar) FROM DOKLADY D WHERE D.ID_Kontakt=@ID AND D.Cislo_Dokladu='EDIONLINE-AUTO'", Supplier))
+    End Function
+
+    ''' <summary>The automater makes the shipping note a received delivery note, takes it on stock and locks it.</summary>
+    <Fact>
+    Public Sub Automater_ReceivesTheSuppliersDeliveryNoteOnStock()
+        Assert.True(Automate(Core.NETCore.EDI.EDIAutomaterErrBehavior.ReceiveNothing, "SUP-100"))
+        Assert.Equal({Tuple.Create(Product, 2.0)}, Items("EDIONLINE-AUTO"))
+        Assert.Equal("1 1", Received())
+    End Sub
+
+    ''' <summary>
+    ''' A line whose part is in no minicross keeps the note off stock under ReceiveNothing (the pass
+    ''' fails); ReceiveOnlyOk takes the good line on stock and leaves the note open.
+    ''' </summary>
+    <Fact>
+    Public Sub Automater_ALineWithoutProductFollowsTheErrorBehaviour()
+        Assert.False(Automate(Core.NETCore.EDI.EDIAutomaterErrBehavior.ReceiveNothing, "SUP-100", "SUP-999"))
+        Assert.Equal({Tuple.Create(Product, 2.0), Tuple.Create(-1, 2.0)}, Items("EDIONLINE-AUTO").OrderByDescending(Function(t) t.Item1))
+        Assert.Equal("0 0", Received())
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID)", Supplier)
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", Supplier)
+        Assert.True(Automate(Core.NETCore.EDI.EDIAutomaterErrBehavior.ReceiveOnlyOk, "SUP-100", "SUP-999"))
+        Assert.Equal("1 0", Received())
+    End Sub
+#End Region
 
 End Class

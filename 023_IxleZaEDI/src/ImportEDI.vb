@@ -185,7 +185,7 @@ Public Class ImportEDI
     Private Sub ValidateFile()
 
         Try
-            Dim MainForm As NETCore.UserInterface.MainForm = NETCore.UserInterface.MainForm.GetNew
+            Dim MainForm As NETCore.UserInterface.IMainForm = NETCore.UserInterface.MainForm.GetNew
             MainForm.RaiseProgress(1, 1, "Načítám data ze souboru : " & txtNazevSouboru.Text)
 
             ' Cleared first so that a failed load leaves nothing from an earlier source.
@@ -225,7 +225,7 @@ Public Class ImportEDI
             ReadInovices()
         End Try
         SetTlacitka()
-        Dim MainForm01 As NETCore.UserInterface.MainForm = NETCore.UserInterface.MainForm.GetNew
+        Dim MainForm01 As NETCore.UserInterface.IMainForm = NETCore.UserInterface.MainForm.GetNew
         MainForm01.RaiseProgress()
     End Sub
 
@@ -259,7 +259,7 @@ Public Class ImportEDI
         dt.Columns.Add("CastkasDPH", Type.GetType("System.String"))
         dt.Columns.Add("Mena", Type.GetType("System.String"))
 
-        Dim MainForm As NETCore.UserInterface.MainForm = NETCore.UserInterface.MainForm.GetNew
+        Dim MainForm As NETCore.UserInterface.IMainForm = NETCore.UserInterface.MainForm.GetNew
         Dim iPos As Integer = 0
         For Each faktura As Invoice In InvoicesList
             iPos = iPos + 1
@@ -329,7 +329,7 @@ Public Class ImportEDI
         dt.Columns.Add("Castka", Type.GetType("System.String"))
         dt.Columns.Add("CastkasDPH", Type.GetType("System.String"))
         dt.Columns.Add("Mena", Type.GetType("System.String"))
-        Dim MainForm As NETCore.UserInterface.MainForm = NETCore.UserInterface.MainForm.GetNew
+        Dim MainForm As NETCore.UserInterface.IMainForm = NETCore.UserInterface.MainForm.GetNew
         Dim iPos As Integer = 0
         For Each faktura As DeliveryNote In DeliveryNotesList
             iPos = iPos + 1
@@ -810,7 +810,7 @@ Public Class ImportEDI
     End Sub
 
     Private Sub GetONLINEData()
-        Dim mainForm As NETCore.UserInterface.MainForm = NETCore.UserInterface.MainForm.GetNew()
+        Dim mainForm As NETCore.UserInterface.IMainForm = NETCore.UserInterface.MainForm.GetNew()
         mainForm.RaiseProgress(1, 1, "Inicializace webové služby")
 
         Dim Web2WS As Web2WSClient = Nothing

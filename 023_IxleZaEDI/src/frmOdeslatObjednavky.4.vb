@@ -114,7 +114,7 @@ Partial Public Class frmOdeslatObjednavky
 
     End Sub
 
-    Private WithEvents AsyncTester As System.ComponentModel.BackgroundWorker
-    Private WithEvents AsyncSender As System.ComponentModel.BackgroundWorker
+    Private WithEvents AsyncTester As New System.ComponentModel.BackgroundWorker
+    Private WithEvents AsyncSender As New System.ComponentModel.BackgroundWorker
 
 End Class

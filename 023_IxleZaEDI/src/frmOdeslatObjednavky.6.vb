@@ -207,6 +207,8 @@ Partial Public Class frmOdeslatObjednavky
     ''' </summary>
     Private ReadOnly Property IsSpecialOrder As Boolean
         Get
+            ' A supplier that lists no order types leaves the combo empty: an ordinary order.
+            If cboTypObjednavky.SelectedItem Is Nothing Then Return False
             If cboTypObjednavky.SelectedItem.DataValue <> InterfaceDefinition.Enums.DruhObjednavky.Bezna And cboTypObjednavky.SelectedItem.DataValue <> InterfaceDefinition.Enums.DruhObjednavky.Stazena Then
                 Return True
             Else
@@ -326,7 +328,7 @@ Partial Public Class frmOdeslatObjednavky
                     Select Case R.Value.SupplierOrderStatus
                         Case InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse.OrderRequestResponseStatus.ErrorOnImport
                             txtResult.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " Chyba při odesílání: " & R.Value.ErrDesc & vbNewLine)
-                        Case InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse.OrderRequestResponseStatus.OK
+                        Case InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse.OrderRequestResponseStatus.OK, InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse.OrderRequestResponseStatus.FinalOK
                             txtResult.AppendText("U dodavatele vytvořena objednávka: " & R.Value.SupplierOrderNo & " objednáno : " & R.Value.CustomerRequest.ItemsImported.Count & "." & vbNewLine)
 
                             ' The result is saved, unsent items are deleted and the order is

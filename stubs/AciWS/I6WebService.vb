@@ -21,6 +21,11 @@ Namespace Core.AciWS
             Return Dotaz("GetResultByCode?name=" & Uri.EscapeDataString(Name) & "&code=" & Uri.EscapeDataString(Code))
         End Function
 
+        ''' <summary>Zkouska spojeni: jmeno prihlaseneho zakaznika (chyba pri spatnem prihlaseni).</summary>
+        Public Function HelloWorld() As String
+            Return Dotaz("HelloWorld").InnerText
+        End Function
+
         Private Function Dotaz(ByVal Cesta As String) As Xml.XmlNode
             Using wc As New Net.WebClient With {.Credentials = Credentials, .Encoding = Text.Encoding.UTF8}
                 Dim doc As New Xml.XmlDocument

@@ -84,6 +84,8 @@ Public Class Server
         vysledek.AppendChild(vysledek.CreateElement("Result"))
         Dim operace As String = Req.Url.Segments.Last
         Select Case operace
+            Case "HelloWorld"
+                vysledek.DocumentElement.InnerText = "OK"
             Case "GetResult"
                 Dim f = IO.Path.Combine(iSlozka, IO.Path.GetFileName(q("name")) & ".xml")
                 If IO.File.Exists(f) Then vysledek.Load(f)

@@ -41,6 +41,13 @@ Namespace Core.wsGallenex2
         Public quantity As Double
     End Class
 
+    ''' <summary>Stav jednoho zbozi (article) na jednom skladu dodavatele (wareId).</summary>
+    Public Class stavSkladu
+        Public wareId As Integer
+        Public article As String = ""
+        Public quantity As Double
+    End Class
+
     Public Class IxlezaDataEDI
         Public Property Url As String = If(Environment.GetEnvironmentVariable("IXLEZA_GALLENEX_URL"), "http://127.0.0.1:8091/")
 
@@ -81,6 +88,13 @@ Namespace Core.wsGallenex2
             Dim ser As New XmlSerializer(GetType(orderDef2()))
             ser.Serialize(sw, Radky)
             Return Zavolat(Of String)("SendOrderItemsByStock", Login, Heslo, "&poznamka=" & Uri.EscapeDataString(Poznamka & ""), sw.ToString)
+        End Function
+
+        ''' <summary>Stavy skladu dodavatele pro zadane zbozi: radek za kazdy sklad, ktery zbozi vede.</summary>
+        Public Function GetStavySkladu(ByVal Login As String, ByVal Heslo As String, ByVal Articles As String()) As stavSkladu()
+            Dim sw As New IO.StringWriter
+            Call New XmlSerializer(GetType(String())).Serialize(sw, Articles)
+            Return Zavolat(Of stavSkladu())("GetStavySkladu", Login, Heslo, "", sw.ToString)
         End Function
     End Class
 End Namespace

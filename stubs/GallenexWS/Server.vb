@@ -2,7 +2,7 @@
 ' calls of IxlezaDataEDI from its own store, a folder (IXLEZA_GALLENEX_DATA):
 '   ucty.txt            its customers, one a line: login;heslo;name
 '   dodaci\*.xml        delivery notes (doklad), faktury\*.xml and dobropisy\*.xml (doklad2), one a file
-'   sklad.txt           its warehouses' stock: wareId;article;quantity
+'   sklad.txt           its warehouses' stock: wareId;article;quantity (GetStavySkladu reads it)
 '   objednavky\*.xml    the orders it took (written here; the stock is lowered by them)
 ' Start: mono GallenexWS.exe [port] [folder] (8091); or Server.Start(port, folder) in the same process.
 Imports System.Net
@@ -97,8 +97,18 @@ Public Class Server
             Case "GetFaktury" : Return Doklady(Of doklad2)("faktury", datum, Function(x) x.datum)
             Case "GetDobropisy" : Return Doklady(Of doklad2)("dobropisy", datum, Function(x) x.datum)
             Case "SendOrderItemsByStock" : Return Objednat(Req)
+            Case "GetStavySkladu" : Return Stavy(Req)
         End Select
         Throw New NotSupportedException(operace)
+    End Function
+
+    ''' <summary>Radky skladu (sklad.txt) se zbozim, na ktere se dotaz pta.</summary>
+    Private Shared Function Stavy(ByVal Req As HttpListenerRequest) As stavSkladu()
+        Dim zbozi As String()
+        Using r As New IO.StreamReader(Req.InputStream, Text.Encoding.UTF8)
+            zbozi = CType(New XmlSerializer(GetType(String())).Deserialize(r), String())
+        End Using
+        Return Radky("sklad.txt").Where(Function(x) zbozi.Contains(x(1))).Select(Function(x) New stavSkladu With {.wareId = CInt(x(0)), .article = x(1), .quantity = Val(x(2))}).ToArray
     End Function
 
     ''' <summary>Prijme objednavku, kdyz sklad dodavatele ma kazdy radek v pozadovanem mnozstvi; jinak ji odmitne celou.</summary>

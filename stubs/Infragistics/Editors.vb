@@ -603,6 +603,16 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Sub OnEditorButtonClick(button As EditorButton)
             RaiseEvent EditorButtonClick(Me, New EditorButtonEventArgs(button, Me))
         End Sub
+
+        ''' <summary>An index outside the list (0 of an empty list) leaves nothing chosen, as the editor does, instead of throwing.</summary>
+        Public Overrides Property SelectedIndex As Integer
+            Get
+                Return MyBase.SelectedIndex
+            End Get
+            Set(value As Integer)
+                MyBase.SelectedIndex = If(value >= -1 AndAlso value < MyBase.Items.Count, value, -1)
+            End Set
+        End Property
     End Class
 
     Public Class UltraCheckEditor

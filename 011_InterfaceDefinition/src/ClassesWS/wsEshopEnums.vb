@@ -79,6 +79,11 @@ Namespace ClassesWS
         <DataMember()> ServiceNotAllowed = 714
         <DataMember()> ServiceAccessNotActive = 715
         <DataMember()> SERVICENOTCONFIGURED = 716
+        ''' <summary>Odpovedi EDI sluzby dodavatele pri stahovani dokladu (import EDI 023).</summary>
+        <DataMember()> NeniNastavenExterniWebServisSDodavatelem = 110
+        <DataMember()> ChybaLogin = 111
+        <DataMember()> NemaPravoNaImportToHotoTypuDokladu = 112
+        <DataMember()> Exception = 113
     End Enum
 #End Region
 End Namespace

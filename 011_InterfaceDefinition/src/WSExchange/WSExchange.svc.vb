@@ -248,6 +248,11 @@ Partial Public Class WSExchangeOrders
                 [NotFound] = 9
                 ItemNotOnStock = 11
                 SupplierConectionError = 12
+                ''' <summary>Stavy z overeni dostupnosti u dodavatele (odeslani objednavky 023): neobjednatelne, skladem, jen cast, neovereno.</summary>
+                NotOrderable = ItemNotOnStock
+                InStock = [OK]
+                SomeQtyAvailable = 110
+                NotChecked = _NA
             End Enum
 
             Private iItemState As ItemStates = ItemStates._NA

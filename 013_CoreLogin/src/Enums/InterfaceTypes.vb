@@ -9,5 +9,7 @@ Public Enum InterfaceTypes
     StandardV9 = 102
     ''' <summary>Okenni rozhrani (jak ho jmenuji objednavky, 053).</summary>
     GUI = Standard
+    ''' <summary>Sluzba bez okna (EDI automat 023 pak nehlasi prubeh hlavnimu oknu).</summary>
+    Service = 110
 End Enum
 End Namespace

@@ -75,7 +75,10 @@ Public Class ExchangeRates
         FromSettingsCurrencyRelation = BuyPriceCalculation
         ' 022's import of groups: the rate of a supplier's purchase prices for new product cards.
         MarketingProduct_Create_import = BuyPriceCalculation
-    End Enum
+            ' Nakup (prijate faktury), jak ho jmenuji EDI automat a import EDI (023).
+        NakupFaktur = BuyInvoice
+        Nakupni = BuyInvoice
+End Enum
 
     ''' <summary>
     ''' Result of GetExchnageRateCNB. Koeficient is the reciprocal of Kurz.

@@ -17,10 +17,13 @@ Public Class CurrentSessionInfo
         End Get
     End Property
 
-    Public ReadOnly Property IDSklad As Integer
+    Public Property IDSklad As Integer
         Get
             Return iIDSklad
         End Get
+        Set(ByVal value As Integer)
+            iIDSklad = value
+        End Set
     End Property
 
     ''' <summary>

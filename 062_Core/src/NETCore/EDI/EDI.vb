@@ -22,7 +22,7 @@ Partial Public Class EDIOnline
         polcar_ws = 4
         gallenex = 5
         geparts = 6
-        Online = 7
+        Online = 5
         ''' <summary>Jmena, pod kterymi typy sluzeb ctou casti 023 (motoprofil_ws, polcar_ws).</summary>
         Motoprofil = 3
         Polcar = 4

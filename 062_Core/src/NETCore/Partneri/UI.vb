@@ -3,7 +3,7 @@ Namespace NETCore.Partneri
 ''' Seznamy a okna partneru, ktera casti otviraji: skupiny objednavek, provozovny, bonita, profily
 ''' objednavani, vyvoj obratu.
 ''' </summary>
-Public Class UI
+Partial Public Class UI
 
     ''' <summary>Zalozka, na ktere se otevre nastaveni dodavatele (FrmNastaveniDodavatele).</summary>
     Public Enum SupllierSection

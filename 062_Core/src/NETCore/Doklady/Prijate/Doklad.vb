@@ -70,8 +70,8 @@ Public Class Doklad
     ''' Naskladni polozky prijateho dokladu, ktere jeste nejsou na prijemce: zalozi prijemku od
     ''' dodavatele dokladu do skladu IDSklad a zapise na ni polozky (karty se zalozi).
     ''' </summary>
-    Public Shared Sub NaskladnitDoklad(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Zobrazeni As Enums.TypZobrazeniPolozek, ByVal IDSklad As Integer, ByVal IDStredisko As Integer,
-                                       ByVal Zpracovat As Boolean, ByVal PriChybe As EDI.EDIAutomaterErrBehavior, ByVal Tichy As Boolean, ByVal Zamknout As Boolean)
+    Public Shared Function NaskladnitDoklad(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Zobrazeni As Enums.TypZobrazeniPolozek, ByVal IDSklad As Integer, ByVal IDStredisko As Integer,
+                                       ByVal Zpracovat As Boolean, ByVal PriChybe As EDI.EDIAutomaterErrBehavior, ByVal Tichy As Boolean, ByVal Zamknout As Boolean) As Boolean
         Dim Polozky As New DataTable
         Dim cm As New SqlCommand("SELECT ID, ID_Produkt, Mnozstvi_Prijem, Cena_MJ_Nakupni, Poznamka FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
         Try
@@ -80,7 +80,16 @@ Public Class Doklad
         Finally
             Database.Close(cm)
         End Try
-        If Polozky.Rows.Count = 0 Then Exit Sub
+        If Polozky.Rows.Count = 0 Then Return False
+        ' Polozka bez vazby na produkt se nenaskladni (bez automatu, None, se prijme vse); pri ReceiveOnlyOk ani polozka bez nakupni ceny.
+        ' Chybna polozka pri zastaveni nebo preskoceni dokladu neprijme nic.
+        Dim Chybna = Function(r As DataRow) PriChybe <> EDI.EDIAutomaterErrBehavior.None AndAlso Val(r("ID_Produkt") & "") < 1 OrElse (PriChybe = EDI.EDIAutomaterErrBehavior.ReceiveOnlyOk AndAlso Database.cSysnum(r("Cena_MJ_Nakupni") & "") = 0)
+        Dim Spatne = Polozky.Rows.Cast(Of DataRow).Where(Chybna).ToList
+        If Spatne.Count > 0 AndAlso (PriChybe = EDI.EDIAutomaterErrBehavior.Zastavit OrElse PriChybe = EDI.EDIAutomaterErrBehavior.ReceiveNothing) Then Return False
+        For Each r In Spatne
+            Polozky.Rows.Remove(r)
+        Next
+        If Polozky.Rows.Count = 0 Then Return False
         Dim SkladSession As New CurrentConnection.CurrentSessionInfo(IDStredisko, IDSklad)
         Dim IDPrijemka As Integer = Warehouse.Prijemka.Create(SkladSession, IDDodavatel(IDDoklad), -1, Warehouse.Enums.DruhPrijmu.BeznyPrijem, Now)
         For Each Radek As DataRow In Polozky.Rows
@@ -98,7 +107,8 @@ Public Class Doklad
                 Database.Close(cm)
             End Try
         Next
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>Prepocte castky dokladu ze soucu jeho polozek.</summary>
     Public Shared Sub PrepocetCastek(ByVal ID As Integer)

@@ -27,7 +27,12 @@ Namespace NETCore.Doklady.Prijate.Enums
         MnozstvoveZmeny_CenaPoJednotkach = Zbozi
         Skupiny = Zbozi
         NotDefined = Vse
-    End Enum
+            ' Jak je jmenuje EDI automat a import EDI (023).
+        Multi = Zbozi
+        JednoZobrazeni = Zbozi
+        Zbozi_Sklad = Zbozi
+        Zbozi_Materialy = Zbozi
+End Enum
 
     ''' <summary>Jak se prijaty doklad otevre (PCLDoklady.Open): normalne, nebo se v okne dodaciho
     ''' listu hned spusti import polozek z objednavek, ze souboru nebo carovych kodu.</summary>

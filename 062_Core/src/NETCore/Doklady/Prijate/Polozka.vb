@@ -1,6 +1,6 @@
 Namespace NETCore.Doklady.Prijate
 ''' <summary>Polozka prijateho dokladu (DOKLADY_Polozky s ID_Doklad).</summary>
-Public Class Polozka
+Partial Public Class Polozka
     ''' <summary>Prijemka, na kterou byla polozka naskladnena (ID_Prijemka); -1 zadna.</summary>
     Public Shared Function IDPrijemka(ByVal ID As Integer) As Integer
         Dim cm As New SqlCommand("SELECT isnull(ID_Prijemka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)

@@ -134,7 +134,10 @@ Namespace NETCore.Doklady.Vydane.Enums
         Velkoobchod = 1001
         Maloobchod = 1002
         Pokladni = 1003
-    End Enum
+            ''' <summary>Polozka zbozi (import EDI 023); nefakturovana polozka dodavatele (EDI automat 023).</summary>
+        Polozka = Zbozi
+        noninvoiced_item = 110
+End Enum
 
     ''' <summary>Smer pohybu polozky dokladu (DOKLADY_Polozky.ID_DruhPohybu): prijem 1 (zaloha), vydej 2.</summary>
     Public Enum TypPohybu

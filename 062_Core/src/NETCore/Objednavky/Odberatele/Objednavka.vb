@@ -3,7 +3,7 @@ Namespace NETCore.Objednavky.Odberatele
 ''' Objednavky odberatelu: zakladani a prevody drzi Core.Shared.Objednavky.Odberatele.Objednavka
 ''' (038), tato trida je dedi a pridava rozhrani casti Objednavky (SetNew/GetInterface).
 ''' </summary>
-Public Class Objednavka
+Partial Public Class Objednavka
     Inherits Core.[Shared].Objednavky.Odberatele.Objednavka
 
     Private Shared iInterface As IxlezaInterface_Objednavky = Nothing

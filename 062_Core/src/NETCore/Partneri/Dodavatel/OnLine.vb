@@ -9,6 +9,11 @@ Public Enum Suppliers
     polcar = 4
     gallenex = 5
     geparts = 6
+    ''' <summary>Dodavatele, jak je jmenuje odeslani objednavky (023): Motorgal a jeho PRO sluzba, sklady GALLENEX a jejich seznam (Doplnky).</summary>
+    Motorgal = 110
+    Motorgal_PRO = 111
+    GALLENEX_Stocks = 112
+    Doplnky = 113
 End Enum
 
 ''' <summary>Volba on-line sluzby dodavatele a jeji nastaveni.</summary>

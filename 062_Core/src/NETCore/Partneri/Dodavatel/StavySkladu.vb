@@ -61,5 +61,16 @@ Public Class StavySkladu
         End Try
     End Function
 
+    ''' <summary>Nazev skladu (pobocky) dodavatele GALLENEX podle jeho cisla, jak ho uvadi stav skladu dodavatele; "" neni-li.</summary>
+    Public Shared Function GetGALLENEXStrediskoNazev(ByVal IDPobocka As Integer) As String
+        Dim cm As New SqlCommand("SELECT TOP 1 Pobocka FROM SYSTEM_Kontakty_Dodavatele_StavSkladu WHERE IDPobocka=@ID AND isnull(Pobocka,'')<>''", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDPobocka)
+            Return Trim(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
 End Class
 End Namespace

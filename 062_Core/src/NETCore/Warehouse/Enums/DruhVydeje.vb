@@ -22,5 +22,7 @@ Public Enum DruhVydeje
     VydejkaMaterial = 1
     ''' <summary>Vydejka polozek prevedenych pri rucni fakturaci (052 FrmFakturace).</summary>
     Faktura = 1
+    ''' <summary>Dodaci list odberateli (refakturace EDI automatu 023).</summary>
+    DodaciList = 1
 End Enum
 End Namespace

@@ -1,0 +1,35 @@
+Namespace NETCore.Doklady.Prijate
+Partial Public Class Doklad
+    ''' <summary>Prijaty doklad lze cely prijmout na sklad (jako DodaciList.LzePrjmoutNaSklad).</summary>
+    Public Shared Function LzePrjmoutNaSklad(ByVal ID As Integer) As Boolean
+        Return DodaciList.LzePrjmoutNaSklad(ID)
+    End Function
+
+    ''' <summary>Uzamkne doklad prijaty cely na sklad (jako FullDocumentLock).</summary>
+    Public Shared Sub FullDocumentLockToStock(ByVal ID As Integer)
+        FullDocumentLock(ID)
+    End Sub
+
+    ''' <summary>
+    ''' Nezbozova (textova) polozka prijateho dokladu: text a oznaceni, mnozstvi a cena bez vazby na
+    ''' produkt; IDSkupina je produkt, pokud ho dodavatel uvadi.
+    ''' </summary>
+    Public Shared Function CreateItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal BezDPH As Boolean, ByVal Kurz As Double, ByVal Mnozstvi As Double,
+                                      ByVal IDSkupina As Integer, ByVal Text As String, ByVal Oznaceni As String, ByVal CenaMJ As Double, ByVal CenaCelkem As Double) As Integer
+        Return CreateItem(Session, IDDoklad, Enums.TypZobrazeniPolozek.Vse, BezDPH, CInt(Vydane.Enums.TypPolozky.Text), Mnozstvi, IDSkupina, Oznaceni, Text, Text, CenaMJ, CenaCelkem, 0, 0, 0, Text, True)
+    End Function
+End Class
+
+Partial Public Class Polozka
+    ''' <summary>Prijaty dodaci list (doklad), na kterem je polozka; -1 zadny.</summary>
+    Public Shared Function IDDodaciList(ByVal ID As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT isnull(ID_Doklad,-1) FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return CInt(Val(cm.ExecuteScalar & ""))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+End Class
+End Namespace

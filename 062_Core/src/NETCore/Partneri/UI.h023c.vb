@@ -1,0 +1,15 @@
+Namespace NETCore.Partneri
+Partial Public Class UI
+    ''' <summary>Partner (SYSTEM_Kontakty) s ICO; prvni podle ID, -1 zadny nebo prazdne ICO.</summary>
+    Public Shared Function FindByICO(ByVal ICO As String) As Integer
+        If Trim(ICO & "").Length = 0 Then Return -1
+        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SYSTEM_Kontakty WHERE replace(ICO,' ','')=@ICO ORDER BY ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ICO", Replace(Trim(ICO), " ", ""))
+            Return CInt(Val(If(cm.ExecuteScalar, -1) & ""))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+End Class
+End Namespace
