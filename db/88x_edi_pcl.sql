@@ -28,3 +28,10 @@ CREATE TABLE DOKLADY_VAZBY_DodaciListy (
     Poznamka nvarchar(255) NULL
 )
 GO
+
+-- The suppliers whose documents the EDI receipt (ImportEDI) fetches on-line: those that use the
+-- Web2 exchange (046 frmEDIConfig) with a service of type 1.
+ALTER TABLE SYSTEM_Kontakty ADD UseWEB2_EDI int NULL
+GO
+ALTER TABLE SYSTEM_Kontakty_Settings ADD EDIWSType int NULL
+GO

@@ -375,6 +375,43 @@ Public Class EDIDodavateleTests
         Assert.True(Automate(Core.NETCore.EDI.EDIAutomaterErrBehavior.ReceiveOnlyOk, "SUP-100", "SUP-999"))
         Assert.Equal("1 0", Received())
     End Sub
+    ''' <summary>
+    ''' 009's EDI receipt (ImportEDI) of a delivery-note file in the program's own XML: the note of
+    ''' our supplier (found by its ICO) becomes a received delivery note, its line in no minicross
+    ''' kept without a product and logged; a note whose ICO is nobody's is not imported.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportEDI_DeliveryNotesOfAFileAreImportedForTheSupplierOfTheirICO()
+        Value("UPDATE SYSTEM_Kontakty SET ICO=N'99887766' WHERE ID=@ID", Supplier)
+        Dim Notes As New InterfaceDefinition.RALMETECInformation.DeliveryNoteList
+        For Each n In {Tuple.Create(1L, "EDIONLINE-XML1", "99887766"), Tuple.Create(2L, "EDIONLINE-XML2", "11111111")}
+            Dim Note As New InterfaceDefinition.RALMETECInformation.DeliveryNote With {.DeliveryNoteID = n.Item1, .Number = n.Item2, .DistributorRegNo1 = n.Item3, .DateCreated = Date.Today, .CurrencyOfPayment = "CZK"}
+            For Each Code In {"SUP-100", "SUP-999"}
+                Note.Items.Add(Code, New InterfaceDefinition.RALMETECInformation.DeliveryNoteItem(Note.Items.Count + 1, 1, -1, -1, Code, Code, "", 3, 0, 40, 48, 120, 145, 120, "ks", "Filtr", "", 21, "", ""))
+            Next
+            Notes.Add(Note)
+        Next
+        Dim FileName = Path.Combine(Store, "dodaci.xml")
+        Notes.SaveToXML_Ixleza().Save(FileName)
+
+        Dim Log As String
+        Using F As New IxleZa.EDI.ImportEDI(IxleZa.EDI.ImportEDI.ImportType.DeliveryNote)
+            F.Show()
+            ' The centre the documents are received for (a control the tabs share), and the file the user picks in the window's file dialog.
+            CType(Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(F, "tbDefault").SharedControls("CboStredisko"), Infragistics.Win.UltraWinEditors.UltraComboEditor).SelectedIndex = 0
+            Find(Of Control)(F, "txtNazevSouboru").Text = FileName
+            F.GetType.GetMethod("ValidateFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, Nothing)
+            Assert.Equal(2, Find(Of UltraGrid)(F, "grd").Rows.Count)
+            Find(Of Ixleza.Controls.IStandardButton)(F, "btn_ImportStart").PerformClick()
+            Log = Find(Of Control)(F, "txtResult").Text
+        End Using
+
+        Assert.Equal({Tuple.Create(Product, 3.0), Tuple.Create(-1, 3.0)}, Items("EDIONLINE-XML1").OrderByDescending(Function(t) t.Item1))
+        Assert.Contains("SUP-999 Položka nenalezena v převodníku MiniCROSS", Log)
+        Assert.Contains("Nenalezena vazba na dodavatele", Log)
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE Cislo_Dokladu=N'EDIONLINE-XML2'")))
+    End Sub
+
 #End Region
 
 End Class

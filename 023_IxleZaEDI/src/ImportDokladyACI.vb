@@ -15,6 +15,8 @@ Public Class ImportDokladyACI
         UnKnown = 0
         Invoices = 1
         DeliveryNote = 2
+        ' Jak ho jmenuji seznamy prijatych dokladu (009).
+        Incomming = Invoices
     End Enum
 
     ''' <summary>

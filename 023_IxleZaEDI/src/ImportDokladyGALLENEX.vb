@@ -40,6 +40,8 @@ Public Class ImportDokladyGALLENEX
         Invoices = 1
         DeliveryNote = 2
         UnKnown = 0
+        ' Jak ho jmenuji seznamy prijatych dokladu (009).
+        Incomming = Invoices
     End Enum
 
     ''' <summary>

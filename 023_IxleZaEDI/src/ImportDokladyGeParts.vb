@@ -17,6 +17,8 @@ Public Class ImportDokladyGeParts
         UnKnown = 0
         Invoices = 1
         DeliveryNote = 2
+        ' Jak ho jmenuji seznamy prijatych dokladu (009).
+        Incomming = Invoices
     End Enum
 
     Dim iIDPartner As Integer = -1

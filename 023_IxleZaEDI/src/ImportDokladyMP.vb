@@ -655,6 +655,8 @@ Public Class ImportDokladyMP
         UnKnown = 0
         Invoices = 1
         DeliveryNote = 2
+        ' Jak ho jmenuji seznamy prijatych dokladu (009).
+        Incomming = Invoices
     End Enum
 
     Public Class WebRespInvoice

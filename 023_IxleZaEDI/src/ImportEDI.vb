@@ -24,6 +24,9 @@ Public Class ImportEDI
         Invoices = 1
         DeliveryNote = 2
         UnKnown = 0
+        ' Jak ho jmenuji seznamy prijatych dokladu (009).
+        Incomming = Invoices
+        DodaciList = DeliveryNote
     End Enum
 
     Public Enum DataSourceType
