@@ -12,7 +12,7 @@ Public Class PCLSkupiny
         ' is working in.
         Return Open(ID, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad)
     End Function
-    Public Function Open(ByVal ID As Integer, ByVal IDSklad As Integer) As Boolean
+    Public Function Open(ByVal ID As Integer, ByVal IDSklad As Integer) As Boolean Implements Core.NETCore.Warehouse.SkladoveKarty.IxlezaInterface_Skupina.Open
         Dim frm As New frmSkladovaSkupina(ID, IDSklad)
         If Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(Core.CurrentConnection.mdCurrent.User.ID) = True Then
             Core.NETCore.UserInterface.MainForm.GetNew.AddForm(frm)

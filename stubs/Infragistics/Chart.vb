@@ -21,7 +21,7 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Percentage = 0 : DataInterval : Smart
     End Enum
     Public Enum ChartTypeData
-        XAxisValues = 0 : XSeries : YAxisValues : YSeries : ChartAndLegend : Primary : ItemLabels : VariesBySeries : Row : RowData : DefaultData : CategorySeries : XDateTimeYValue : List
+        XAxisValues = 0 : XSeries : YAxisValues : YSeries : ChartAndLegend : Primary : ItemLabels : VariesBySeries : Row : RowData : DefaultData : CategorySeries : XDateTimeYValue : List : YAxis
     End Enum
     Public Enum ColorModels
         LinearRange = 0 : CustomLinear : CustomRandom : CustomSkin : PureRandom : Office2007Style : LinearStart : LinearRandom : Random : WireFrame
@@ -150,6 +150,8 @@ Namespace Infragistics.Win.UltraWinChart
         Public Property ModelStyle As ColorModels
         Public Property Scaling As ColorScaling
         Public ReadOnly Property Skin As New ChartSkin
+        ''' <summary>The series' colours in turn, where set; else ColorBegin to ColorEnd.</summary>
+        Public Property CustomPalette As Color()
     End Class
     Public Class ChartDataAppearance
         Public Property SwapRowsAndColumns As Boolean
@@ -339,6 +341,7 @@ Namespace Infragistics.Win.UltraWinChart
 
         ''' <summary>Colour of series s of n, from ColorBegin to ColorEnd with the alpha level.</summary>
         Private Function SeriesColor(s As Integer, n As Integer) As Color
+            If ColorModel.CustomPalette IsNot Nothing AndAlso ColorModel.CustomPalette.Length > 0 Then Return ColorModel.CustomPalette(s Mod ColorModel.CustomPalette.Length)
             Dim f As Double = If(n <= 1, 0, s / (n - 1))
             Dim a = ColorModel.ColorBegin, b = ColorModel.ColorEnd
             Return Color.FromArgb(ColorModel.AlphaLevel, CInt(a.R + (CInt(b.R) - a.R) * f), CInt(a.G + (CInt(b.G) - a.G) * f), CInt(a.B + (CInt(b.B) - a.B) * f))

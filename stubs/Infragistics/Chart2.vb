@@ -7,10 +7,10 @@ Namespace Infragistics.UltraChart.Shared.Styles
         Flat = 0 : Square : Round : Triangle : NoAnchor : SquareAnchor : RoundAnchor : DiamondAnchor : ArrowAnchor : Adjustable
     End Enum
     Public Enum SymbolIcon
-        None = 0 : Circle : Square : Diamond : Triangle : Cross : Character : Random
+        None = 0 : Circle : Square : Diamond : Triangle : Cross : Character : Random : NoSymbol
     End Enum
     Public Enum SymbolIconSize
-        [Default] = 0 : Small : Medium : Large : SizeMedium2 : Custom : [Auto]
+        [Default] = 0 : Small : Medium : Large : SizeMedium2 : Custom : [Auto] : Extra_Large
     End Enum
 End Namespace
 

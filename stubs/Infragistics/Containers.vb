@@ -109,6 +109,7 @@ Namespace Infragistics.Win.UltraWinScrollBar
         Public Property ViewStyle As ScrollBarViewStyle
         Public Property Appearance As New Appearance
         Public Property ScrollBarArrowStyle As Global.Infragistics.Win.UltraWinScrollBar.ScrollBarArrowStyle
+        Public Property ShowMinMaxButtons As DefaultableBoolean
     End Class
 End Namespace
 

@@ -168,6 +168,12 @@ Public Class [Global]
                 Return Nastaveni(100045024) <> 0
             End Get
         End Property
+        ''' <summary>Vydejka z pripravy expedice bere aktualni prodejni cenu misto ceny z objednavky (SET_ID 100008001).</summary>
+        Public ReadOnly Property UpdateCustomerPriceOnDelivery As Boolean
+            Get
+                Return Nastaveni(100008001) <> 0
+            End Get
+        End Property
     End Class
 
     Public Class Enums

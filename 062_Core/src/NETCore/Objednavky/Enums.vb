@@ -7,5 +7,6 @@ Public Enum TypObjednavky
     Prijata = 1
     Odberatel = 1
     Vydana = 2
+    Obj_odberatele = 1
 End Enum
 End Namespace

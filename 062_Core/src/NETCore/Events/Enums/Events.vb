@@ -43,5 +43,9 @@ Public Enum Events
     TaskDelete = 4613
     ''' <summary>Pruvodce objednavkami u dodavatelu zalozil objednavky skupin odberatelu (053).</summary>
     Vizualizace_Pruvodce = 5301
+    ''' <summary>Vydejka zalozena z pripravy expedice (008).</summary>
+    SkladVydejkaAdd = 801
+    ''' <summary>Objednavka odberatele zmenena (seznam pripravy expedice se nacte znovu, 008).</summary>
+    Objednavka_Aktualizace = 802
 End Enum
 End Namespace

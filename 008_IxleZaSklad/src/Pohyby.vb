@@ -1,0 +1,34 @@
+''' <summary>
+''' Dotaz na pohyby skladovych karet, spolecny prehledum ctlPohyb_Karta, ctlPohyb_Skupina a
+''' ctlPohybMultiskupina: polozka (ID), doklad (cislo, datum, druh pohybu), sklad karty, produkt,
+''' mnozstvi prijate a vydane a ceny.
+''' </summary>
+Friend Module Pohyby
+
+    ''' <summary>Karty produktu skupiny @ID: skupina sama a jeji podkarty.</summary>
+    Public Const Skupina As String = "(SKLAD_Produkty.ID = @ID OR SKLAD_Produkty.ID_Parent = @ID)"
+
+    ''' <summary>Naplni Grid pohyby podle Podminka (parametry @ID a @Sklad).</summary>
+    Public Sub Nacist(ByVal Grid As Core.IxleZaGrid, ByVal Podminka As String, ByVal ID As Integer, ByVal IDSklad As Integer)
+        Dim cm As New SqlClient.SqlCommand("SELECT DOKLADY_Polozky.ID, DOKLADY_Prijemky.Cislo, DOKLADY_Prijemky.Datum, DOKLADY_Prijemky.ID_Typ, SKLAD_Karty.ID_Sklad, " &
+                                           "SKLAD_Produkty.Kod_Zbozi, DOKLADY_Polozky.Mnozstvi_Prijem, DOKLADY_Polozky.Mnozstvi_Vydej, DOKLADY_Polozky.Cena_MJ_Nakupni, " &
+                                           "DOKLADY_Polozky.Cena_MJ_PoSleve, DOKLADY_Polozky.Poznamka " &
+                                           "FROM DOKLADY_Polozky INNER JOIN DOKLADY_Prijemky ON DOKLADY_Polozky.ID_Prijemka = DOKLADY_Prijemky.ID " &
+                                           "INNER JOIN SKLAD_Karty ON DOKLADY_Polozky.ID_SkladKarta = SKLAD_Karty.ID " &
+                                           "LEFT OUTER JOIN SKLAD_Produkty ON SKLAD_Karty.ID_Produkt = SKLAD_Produkty.ID " &
+                                           "WHERE " & Podminka & " ORDER BY DOKLADY_Prijemky.Datum DESC, DOKLADY_Polozky.ID DESC", Core.NETCore.Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.Parameters.AddWithValue("@Sklad", IDSklad)
+            Dim dt As New DataTable
+            Using da As New SqlClient.SqlDataAdapter(cm)
+                da.Fill(dt)
+            End Using
+            Grid.DataSource = dt
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+        Finally
+            Core.NETCore.Database.Close(cm)
+        End Try
+    End Sub
+End Module

@@ -1,0 +1,21 @@
+''' <summary>
+''' Pohyby skladove skupiny v jednom skladu (okno frmSkladovaSkupina): polozky prijemek a vydejek
+''' vsech karet skupiny (produkt skupiny nebo jeho podkarty) v danem skladu, nejnovejsi nahore.
+''' </summary>
+Public Class ctlPohyb_Skupina
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents IxleZaGrid1 As Core.IxleZaGrid
+
+    Public Sub New()
+        IxleZaGrid1 = New Core.IxleZaGrid
+        IxleZaGrid1.Dock = DockStyle.Fill
+        IxleZaGrid1.Name = "IxleZaGrid1"
+        Me.Controls.Add(IxleZaGrid1)
+    End Sub
+
+    ''' <summary>Nacte pohyby skupiny IDSkupina ve skladu IDSklad.</summary>
+    Public Sub Nacist(ByVal IDSkupina As Integer, ByVal IDSklad As Integer)
+        Pohyby.Nacist(IxleZaGrid1, Pohyby.Skupina & " AND SKLAD_Karty.ID_Sklad = @Sklad", IDSkupina, IDSklad)
+    End Sub
+End Class

@@ -1,0 +1,84 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' 008 Sklad's screens on the SQL Server stand-in: EXPEDICE, the dispatch preparation
+''' (PripravaVydeje with the order list pv_Objednavky and the order detail pv_Detail), which issues
+''' a customer order's items to be dispatched on a delivery note (Core Warehouse.Vydejka.CreateFromOrder).
+''' </summary>
+<Collection("Start")>
+Public Class SkladKartyTests
+    Implements IDisposable
+
+    Private ReadOnly Odberatel As Integer
+    Private ReadOnly Produkt As Integer
+    Private ReadOnly Karta As Integer
+    Private Objednavka As Integer = -1
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, ID_Mena) VALUES (N'T008K odběratel', 1); SELECT SCOPE_IDENTITY()"))
+        Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T008K-1', 1); SELECT SCOPE_IDENTITY()"))
+        Karta = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO) VALUES (1, @ID, 4); SELECT SCOPE_IDENTITY()", Produkt))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM DOKLADY_Prijemky WHERE ID IN (SELECT ID_Prijemka FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID)", Karta)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID", Karta)
+        Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)
+        Value("DELETE FROM OBJEDNAVKY WHERE ID=@ID", Objednavka)
+        Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", Karta)
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T008K%'")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Odberatel)
+    End Sub
+
+    ''' <summary>A customer order in the session's warehouse: 5 ordered at 120, Expedovat to dispatch.</summary>
+    Private Sub ObjednavkaKExpedici(Expedovat As Double)
+        Objednavka = CInt(Value("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, Cislo_Objednavky, ID_Kontakt, ID_Prijemce, ID_Sklad, ID_Stredisko) VALUES (1, GetDate(), 'T008K-OBJ', @ID, @ID, 1, 1); SELECT SCOPE_IDENTITY()", Odberatel))
+        Value("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, Mnozstvi, Mnozstvi_Dodano, Mnozstvi_Expedovat, Cena_MJ_PoSleve) VALUES (@ID, " & Produkt & ", 5, 0, " & Expedovat & ", 120)", Objednavka)
+    End Sub
+
+    ''' <summary>
+    ''' Opens EXPEDICE as 020's MainForm.RunModuleInternal does (right 273, PripravaVydeje), picks the
+    ''' order in the list, leaves the delivery-note print unticked and presses Výdejka.
+    ''' </summary>
+    Private Sub Expedovat()
+        Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(273))
+        Using F As New IxleZa.Sklad.PripravaVydeje With {.ModuleKey = "EXPEDICE"}
+            F.Show()
+            Application.DoEvents()
+            Dim Grd = Find(Of Core.IxleZaGrid)(Find(Of IxleZa.Sklad.pv_Objednavky)(F, "Pv_Objednavky1"), "Grd")
+            Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = Objednavka).Selected = True
+            Dim Detail = Find(Of IxleZa.Sklad.pv_Detail)(F, "Pv_Detail1")
+            Assert.Equal("T008K-OBJ", Find(Of Control)(Detail, "LblCislo").Text)
+            Find(Of CheckBox)(Detail, "chkNabizetTiskVydejky").Checked = False
+            Find(Of Button)(Detail, "BtnVydejka").PerformClick()
+        End Using
+    End Sub
+
+    ''' <summary>EXPEDICE issues the order's 3 pieces to dispatch on a delivery note for the customer.</summary>
+    <Fact>
+    Public Sub Expedice_IssuesOrderItemsOnDeliveryNote()
+        ObjednavkaKExpedici(3)
+        Expedovat()
+        Dim Vydejka = CInt(Value("SELECT ID FROM DOKLADY_Prijemky WHERE ID_Objednavka=@ID", Objednavka))
+        Assert.Equal(Odberatel, CInt(Value("SELECT ID_Dodavatel FROM DOKLADY_Prijemky WHERE ID=@ID", Vydejka)))
+        Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi_Vydej FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", Vydejka)))
+        Assert.Equal(120.0, CDbl(Value("SELECT Cena_MJ_PoSleve FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", Vydejka)))
+        Assert.Equal(1.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+        Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi_Dodano FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)))
+        Assert.Equal(0.0, CDbl(Value("SELECT Mnozstvi_Expedovat FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)))
+    End Sub
+
+    ''' <summary>An item to dispatch beyond the stock (5 against 4 on the card) stops the delivery note.</summary>
+    <Fact>
+    Public Sub Expedice_ShortStockMakesNoDeliveryNote()
+        ObjednavkaKExpedici(5)
+        Expedovat()
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Prijemky WHERE ID_Objednavka=@ID", Objednavka)))
+        Assert.Equal(4.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+    End Sub
+End Class
