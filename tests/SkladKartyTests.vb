@@ -3,7 +3,9 @@ Imports Core.Login.Enums
 Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>
-''' 008 Sklad's screens on the SQL Server stand-in: EXPEDICE, the dispatch preparation
+''' 008 Sklad's screens on the SQL Server stand-in: SKLAD_PODKARTY, the stock-card list of the
+''' session's warehouse (frmList_Karty: stock, reservations, what is free; a card deleted only
+''' without movements), and EXPEDICE, the dispatch preparation
 ''' (PripravaVydeje with the order list pv_Objednavky and the order detail pv_Detail), which issues
 ''' a customer order's items to be dispatched on a delivery note (Core Warehouse.Vydejka.CreateFromOrder).
 ''' </summary>
@@ -30,9 +32,83 @@ Public Class SkladKartyTests
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID", Karta)
         Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)
         Value("DELETE FROM OBJEDNAVKY WHERE ID=@ID", Objednavka)
-        Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", Karta)
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt=@ID", Produkt)
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T008K%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Odberatel)
+    End Sub
+
+    Private Shared Sub WaitFor(Done As Func(Of Boolean))
+        Dim Until = Now.AddSeconds(60)
+        Do Until Done() OrElse Now > Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(Done())
+    End Sub
+
+    ''' <summary>Answers each message box with Answer while Action runs.</summary>
+    Private Shared Sub Answering(Answer As DialogResult, Action As Action)
+        Using Tick As New Timer With {.Interval = 150}
+            AddHandler Tick.Tick, Sub()
+                                      Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                      If f IsNot Nothing Then f.DialogResult = Answer
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+    End Sub
+
+    ''' <summary>Opens SKLAD_PODKARTY as 020's MainForm.RunModuleInternal does (right 137, frmList_Karty).</summary>
+    Private Shared Function SeznamKaret() As IxleZa.Sklad.frmList_Karty
+        Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(137))
+        Dim F As New IxleZa.Sklad.frmList_Karty With {.ModuleKey = "SKLAD_PODKARTY"}
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    Private Shared Function Radek(Grd As Core.IxleZaGrid, ID As Integer) As UltraGridRow
+        Return Grd.Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) CInt(r.Cells("ID").Value) = ID)
+    End Function
+
+    ''' <summary>SKLAD_PODKARTY lists the card with its stock, reservation and what is free.</summary>
+    <Fact>
+    Public Sub SkladPodkarty_ListsCardsOfWarehouse()
+        Value("UPDATE SKLAD_Karty SET MJ_Rezervace=1 WHERE ID=@ID", Karta)
+        Using F = SeznamKaret()
+            Dim Grd = Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1")
+            WaitFor(Function() Radek(Grd, Karta) IsNot Nothing)
+            Dim R = Radek(Grd, Karta)
+            Assert.Equal("T008K-1", CStr(R.Cells("Kod_Zbozi").Value))
+            Assert.Equal(4.0, CDbl(R.Cells("MJ_Skladem").Value))
+            Assert.Equal(3.0, CDbl(R.Cells("MJ_Dispozice").Value))
+        End Using
+    End Sub
+
+    ''' <summary>A card with a movement is not deleted; one without movements and stock is, after Yes.</summary>
+    <Fact>
+    Public Sub SkladPodkarty_DeletesOnlyCardWithoutMovements()
+        ObjednavkaKExpedici(1)
+        Expedovat()
+        Dim Prazdna = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO) VALUES (1, @ID, 0); SELECT SCOPE_IDENTITY()", Produkt))
+        Using F = SeznamKaret()
+            Dim Grd = Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1")
+            WaitFor(Function() Radek(Grd, Prazdna) IsNot Nothing)
+            For Each ID In {Karta, Prazdna}
+                Grd.Selected.Rows.Clear()
+                Radek(Grd, ID).Selected = True
+                Answering(DialogResult.Yes, Sub() ClickTool(F, "Delete"))
+            Next
+        End Using
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Karty WHERE ID=@ID", Prazdna)))
+    End Sub
+
+    Private Shared Sub ClickTool(Owner As Control, Key As String)
+        Dim Bar = DirectCast(Owner.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+        GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
+        Application.DoEvents()
     End Sub
 
     ''' <summary>A customer order in the session's warehouse: 5 ordered at 120, Expedovat to dispatch.</summary>

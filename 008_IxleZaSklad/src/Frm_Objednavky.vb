@@ -109,7 +109,7 @@ Public Class Frm_Objednavky
         ' Both checks must pass, so a double-click with no selected row or a non-positive ID opens
         ' nothing.
         If Grd.Selected.Rows.Count > 0 AndAlso Grd.SelectedID > 0 Then
-            Objednavky.Dodavatele.Objednavka.GetInterface.Open(Me, Grd.SelectedID)
+            Core.NETCore.Objednavky.Dodavatele.Objednavka.GetInterface.Open(Me, Grd.SelectedID)
         End If
     End Sub
 

@@ -6,7 +6,7 @@
 Friend Module Pohyby
 
     ''' <summary>Karty produktu skupiny @ID: skupina sama a jeji podkarty.</summary>
-    Public Const Skupina As String = "(SKLAD_Produkty.ID = @ID OR SKLAD_Produkty.ID_Parent = @ID)"
+    Public Const PodminkaSkupiny As String = "(SKLAD_Produkty.ID = @ID OR SKLAD_Produkty.ID_Parent = @ID)"
 
     ''' <summary>Naplni Grid pohyby podle Podminka (parametry @ID a @Sklad).</summary>
     Public Sub Nacist(ByVal Grid As Core.IxleZaGrid, ByVal Podminka As String, ByVal ID As Integer, ByVal IDSklad As Integer)

@@ -16,6 +16,6 @@ Public Class ctlPohybMultiskupina
 
     ''' <summary>Nacte pohyby skupiny IDSkupina ve vsech skladech.</summary>
     Public Sub Nacist(ByVal IDSkupina As Integer)
-        Pohyby.Nacist(IxleZaGrid1, Pohyby.Skupina, IDSkupina, -1)
+        Pohyby.Nacist(IxleZaGrid1, Pohyby.PodminkaSkupiny, IDSkupina, -1)
     End Sub
 End Class

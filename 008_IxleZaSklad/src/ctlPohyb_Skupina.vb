@@ -16,6 +16,6 @@ Public Class ctlPohyb_Skupina
 
     ''' <summary>Nacte pohyby skupiny IDSkupina ve skladu IDSklad.</summary>
     Public Sub Nacist(ByVal IDSkupina As Integer, ByVal IDSklad As Integer)
-        Pohyby.Nacist(IxleZaGrid1, Pohyby.Skupina & " AND SKLAD_Karty.ID_Sklad = @Sklad", IDSkupina, IDSklad)
+        Pohyby.Nacist(IxleZaGrid1, Pohyby.PodminkaSkupiny & " AND SKLAD_Karty.ID_Sklad = @Sklad", IDSkupina, IDSklad)
     End Sub
 End Class

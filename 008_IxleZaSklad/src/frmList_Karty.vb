@@ -505,7 +505,7 @@ Public Class frmList_Karty
                     Me.PrintLabels()
 
                 Case "Export"
-                    If Core.NETCore.Users.AccessRightManager.OveritOpravneni(Core.NETCore.Users.AccessRight.Export) = False Then Exit Sub
+                    If Core.NETCore.Users.AccessRightManager.OveritOpravneni(Core.NETCore.Users.Enums.ZakladniPravo.Export) = False Then Exit Sub
                     Core.NETCore.Exporting.DataExporter.ExportGrid(IxleZaGrid1)
 
                 Case "Import"
@@ -843,7 +843,7 @@ Public Class frmList_Karty
                             ' The date on the label is the code generated for today.
                             stit.Datum = Core.Printing.Print.GenerateLabelCode(Now.Date)
 
-                            Dim docSettings As Core.Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(IDSkupina)
+                            Dim docSettings As Core.[Shared].Setting.Structures.PrintDocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(IDSkupina)
 
                             ' The foreign code is cleared when it equals the group code after
                             ' trimming, so the same code is not printed twice.
@@ -878,7 +878,7 @@ Public Class frmList_Karty
                         Dim i As Integer = 0
                         Dim IDSkupina As Integer = -1
                         Dim printerName As String = ""
-                        Dim docSettings As Core.Setting.Structures.PrintDocumentSetting
+                        Dim docSettings As Core.[Shared].Setting.Structures.PrintDocumentSetting
                         Dim pocetStitkuKarta As String
                         IDSkupina = selectedPrinter.IDTiskopis
                         printerName = selectedPrinter.NazevTiskarny

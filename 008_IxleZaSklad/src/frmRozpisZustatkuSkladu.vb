@@ -25,7 +25,7 @@ Public Class frmRozpisZustatkuSkladu
         IxlezaCaption1.AddSearchColumn("Výrobce/značka", "Vyrobce", False)
         IxlezaCaption1.AddSearchColumn("Název položky", "Nazev", False)
 
-        Me.TextDescription = Sklady.CisloSkladu(iIDSklad) & "-" & Sklady.Name(iIDSklad, True) & ")"
+        Me.TextDescription = Sklady.Number(iIDSklad) & "-" & Sklady.Name(iIDSklad, True) & ")"
 
         ' The first load runs here, before isInitialized is set, so search events raised during
         ' construction do not start a second load.

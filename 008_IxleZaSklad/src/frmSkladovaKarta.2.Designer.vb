@@ -107,7 +107,7 @@ Partial Class frmSkladovaKarta
         Me.UltraTabPageControl14 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
         Me.CtlPohyb_Karta1 = New IxleZa.Sklad.ctlPohyb_Karta()
         Me.UltraTabPageControl15 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
-        Me.CtlDeletedItems1 = New IxleZa.Vydej.ctlDeletedItems()
+        Me.CtlDeletedItems1 = New IxleZa.Sklad.ctlDeletedItems()
         Me.UltraTabPageControl9 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
         Me.LblDodavatel = New Ixleza.Controls.ILabel()
         Me.Label13 = New Ixleza.Controls.ILabel()

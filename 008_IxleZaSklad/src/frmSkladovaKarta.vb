@@ -78,7 +78,7 @@ Partial Public Class frmSkladovaKarta
     Friend WithEvents UltraTabPageControl10 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents UltraTabPageControl11 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents UltraTabPageControl12 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents CtlDeletedItems1 As IxleZa.Vydej.ctlDeletedItems
+    Friend WithEvents CtlDeletedItems1 As ctlDeletedItems
     Friend WithEvents _Skladova_Karta_Fill_Panel_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _Skladova_Karta_Fill_Panel_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _Skladova_Karta_Fill_Panel_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea

@@ -1443,6 +1443,8 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Public ReadOnly Property Row As UltraGridRow
     End Class
+    Public Class CancelableLogicalPrintPageEventArgs : Inherits CancelEventArgs
+    End Class
     Public Class CancelableRowEventArgs : Inherits CancelEventArgs
         Public Sub New(row As UltraGridRow)
             Me.Row = row
@@ -2055,6 +2057,8 @@ Namespace Infragistics.Win.UltraWinGrid
             DisplayLayout.UIElement.LastElementEntered = DisplayLayout.UIElement.ElementFromPoint(e.Location)
         End Sub
 #End Region
+        ''' <summary>Raised for each printed page; the grid here does not print, so it is not raised.</summary>
+        Public Event InitializeLogicalPrintPage As EventHandler(Of CancelableLogicalPrintPageEventArgs)
     End Class
 
     ''' <summary>

@@ -17,6 +17,9 @@ Public Class SettingForSkladProdukty
         JmenoPozice = 4
         Radky_Jednosloupcove = 5
         positionsFromCustomCreation = 6
+        ''' <summary>Jmena seznamu skladovych karet (008): jednoducha pozice karty, rozsirene pozice.</summary>
+        Jednoducha_pozice = Zjednodusene
+        Rozsirena_pozice_2 = Zakladni
     End Enum
 
     ''' <summary>Pozice patri kartam (WHCard), nebo skupinam zbozi (WHGroup).</summary>
@@ -25,6 +28,7 @@ Public Class SettingForSkladProdukty
         WHGroup = 2
         Card = WHCard
         Group = WHGroup
+        Karta = WHCard
     End Enum
 
     ''' <summary>Typ umisteni ve skladu IDSklad (radek 70000001, spolecny vsem skladum).</summary>

@@ -21,5 +21,7 @@ Public Enum EventsPrivate
     EDIAutomaterProtocol = 11
     ''' <summary>Vyhlaseni aktualizace dat (seznam prijemek 009 nacte seznam znovu).</summary>
     VyhlaseniAktualizace = 12
+    ''' <summary>Uzivatel prepnul sklad sezeni (seznam skladovych karet 008 nacte seznam znovu).</summary>
+    Sklad_NastavenNovySklad = 100
 End Enum
 End Namespace
