@@ -20,3 +20,11 @@ LEFT JOIN SKLAD_CIS_Nazvy N ON N.ID = P.ID_Nazev
 LEFT JOIN SKLAD_CIS_ProduktoveSkupiny S ON S.ID = P.ID_Sortiment
 LEFT JOIN a_Ciselnik MJ ON MJ.ID = P.ID_MJ_Zakladni
 GO
+
+-- The other warehouses' stock (frmOtherStockPreview): whether the user may switch the centre.
+ALTER TABLE UZIVATELE ADD PovolitZmenuStrediska int NULL
+GO
+
+-- The stock card's location panel (Umisteni): who assigned a position to the card, and when.
+ALTER TABLE SKLAD_Karty_Pozice ADD Created_IDUser int NULL, Created_Date datetime NULL
+GO

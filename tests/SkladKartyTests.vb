@@ -35,6 +35,7 @@ Public Class SkladKartyTests
         Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt=@ID", Produkt)
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T008K%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Odberatel)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
     End Sub
 
     Private Shared Sub WaitFor(Done As Func(Of Boolean))
@@ -83,6 +84,33 @@ Public Class SkladKartyTests
             Assert.Equal("T008K-1", CStr(R.Cells("Kod_Zbozi").Value))
             Assert.Equal(4.0, CDbl(R.Cells("MJ_Skladem").Value))
             Assert.Equal(3.0, CDbl(R.Cells("MJ_Dispozice").Value))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' SKLAD_PODKARTY's Edit opens the stock card (through PCLKarty, as MapClasses hands it to Core):
+    ''' its code, stock, what is free and, on its movements tab, the item a dispatch issued from it.
+    ''' </summary>
+    <Fact>
+    Public Sub SkladPodkarty_OpensStockCardWithMovements()
+        Core.NETCore.Warehouse.SkladoveKarty.Karta.SetNew(IxleZa.Sklad.PCLKarty.GetNew)
+        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        ObjednavkaKExpedici(1)
+        Expedovat()
+        Using F = SeznamKaret()
+            Dim Grd = Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1")
+            WaitFor(Function() Radek(Grd, Karta) IsNot Nothing)
+            Radek(Grd, Karta).Selected = True
+            ClickTool(F, "Edit")
+        End Using
+        Using K = Application.OpenForms.OfType(Of IxleZa.Sklad.frmSkladovaKarta).Last
+            Assert.Equal("T008K-1", Find(Of Control)(K, "lblKodProduktu").Text)
+            Assert.Equal(Format(3.0, "#0.0"), Find(Of Control)(K, "Lbl_AktualniMn").Text)
+            Dim Pohyby = Find(Of Core.IxleZaGrid)(Find(Of IxleZa.Sklad.ctlPohyb_Karta)(K, "CtlPohyb_Karta1"), "IxleZaGrid1")
+            Dim Pohyb = Pohyby.Rows.Cast(Of UltraGridRow).Single
+            Assert.Equal(1.0, CDbl(Pohyb.Cells("Mnozstvi_Vydej").Value))
+            Assert.Equal(CStr(Value("SELECT Cislo FROM DOKLADY_Prijemky WHERE ID_Objednavka=@ID", Objednavka)), CStr(Pohyb.Cells("Cislo").Value))
         End Using
     End Sub
 

@@ -913,6 +913,9 @@ Public Class IFormMainBar
         LAST_MONTH = LastMonth
         CurrentMonthStart = CurrentMonth
         MesicVcera = LastMonth
+        ' 008's stock card windows: no preset range, this month.
+        Unknown = 0
+        This_Month = CurrentMonth
         Prev_Quarter = LastCompleteQuarter
         ' Statistiky (041): vlastni interval (editory data se nenastavuji), mesic.
         Interval = 0

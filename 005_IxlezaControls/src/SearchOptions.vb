@@ -81,4 +81,6 @@ Public Enum SearchOptions
     Anywhere = Contains
     ' Rucni fakturace vydejek (052): hledani v celem textu.
     Conatining = Contains
+    ' 008's other warehouses' stock: search by parameters, as the bar's default.
+    Parametry = StartWith
 End Enum

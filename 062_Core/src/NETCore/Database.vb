@@ -29,5 +29,10 @@ Public Class Database
         End Try
     End Function
 
+    ''' <summary>Datum d jako text (dd.MM.yyyy HH:mm:ss); nedatum je prazdny text.</summary>
+    Public Overloads Shared Function cStringDate(ByVal d As Object) As String
+        Return cStringDate(d, "")
+    End Function
+
 End Class
 End Namespace

@@ -20,6 +20,8 @@ Public Class SettingForSkladProdukty
         ''' <summary>Jmena seznamu skladovych karet (008): jednoducha pozice karty, rozsirene pozice.</summary>
         Jednoducha_pozice = Zjednodusene
         Rozsirena_pozice_2 = Zakladni
+        ''' <summary>Jednoducha pozice karty se zonami: karta nese text pozice z panelu umisteni (008).</summary>
+        JednoduchoSeZonami = 101
     End Enum
 
     ''' <summary>Pozice patri kartam (WHCard), nebo skupinam zbozi (WHGroup).</summary>
@@ -29,6 +31,8 @@ Public Class SettingForSkladProdukty
         Card = WHCard
         Group = WHGroup
         Karta = WHCard
+        ''' <summary>Jednoduche umisteni s krizenim: skladova karta panel umisteni skryje (008).</summary>
+        Jednoduche_Umisteni_SKrizenim = 101
     End Enum
 
     ''' <summary>Typ umisteni ve skladu IDSklad (radek 70000001, spolecny vsem skladum).</summary>

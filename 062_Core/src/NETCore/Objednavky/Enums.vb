@@ -8,5 +8,7 @@ Public Enum TypObjednavky
     Odberatel = 1
     Vydana = 2
     Obj_odberatele = 1
+    Odberatelská = 1
+    ObjednanoDodavatel = 2
 End Enum
 End Namespace

@@ -534,5 +534,16 @@ Public Class User
             End Try
         End Get
     End Property
+
+    ''' <summary>Uzivatel IDUzivatel smi menit stredisko (UZIVATELE.PovolitZmenuStrediska = 1).</summary>
+    Public Shared Function PovolitZmenuStrediska(ByVal IDUzivatel As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT isnull(PovolitZmenuStrediska,0) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDUzivatel)
+            Return Val(cm.ExecuteScalar & "") = 1
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -61,13 +61,15 @@ Public Class Karta
         Public MJSkladem As Double
         ''' <summary>K dispozici (skladem, zde bez rezervaci).</summary>
         Public MJDispozice As Double
+        ''' <summary>Rezervovano (MJ_Rezervace).</summary>
+        Public MJRezervace As Double
     End Structure
 
     ''' <summary>Zustatek karty (MJ_FIFO); neexistujici karta ma 0.</summary>
     Public Shared ReadOnly Property MJZustatek(ByVal ID As Integer) As Zustatek
         Get
             Dim Skladem As Double = Database.cSysnum(Hodnota("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", ID) & "")
-            Return New Zustatek With {.MJSkladem = Skladem, .MJDispozice = Skladem}
+            Return New Zustatek With {.MJSkladem = Skladem, .MJDispozice = Skladem, .MJRezervace = Database.cSysnum(Hodnota("SELECT MJ_Rezervace FROM SKLAD_Karty WHERE ID=@ID", ID) & "")}
         End Get
     End Property
 

@@ -1,0 +1,39 @@
+''' <summary>
+''' Odstranene polozky skladove karty (zalozka okna frmSkladovaKarta): radky DOKLADY_Polozky_Storno
+''' s ID_SkladKarta karty, s dokladem, mnozstvim, uzivatelem a datem odstraneni, nejnovejsi nahore.
+''' </summary>
+Public Class ctlDeletedItems
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents IxleZaGrid1 As Core.IxleZaGrid
+
+    ''' <summary>Nastavi se prvnim nactenim; okno podle nej nacita az pri otevreni zalozky.</summary>
+    Public Property IsInitialized As Boolean = False
+
+    Public Sub New()
+        IxleZaGrid1 = New Core.IxleZaGrid
+        IxleZaGrid1.Dock = DockStyle.Fill
+        IxleZaGrid1.Name = "IxleZaGrid1"
+        Me.Controls.Add(IxleZaGrid1)
+    End Sub
+
+    ''' <summary>Nacte odstranene polozky karty IDKarta.</summary>
+    Public Sub Nacist(ByVal IDKarta As Integer)
+        IsInitialized = True
+        Dim cm As New SqlClient.SqlCommand("SELECT S.ID, D.Cislo, S.Mnozstvi_Vydej, S.Cena_MJ_PoSleve, S.Deleted_IDAction, S.Deleted_IDUzivatel, S.Deleted_Date " &
+                                           "FROM DOKLADY_Polozky_Storno S LEFT JOIN DOKLADY_Prijemky D ON D.ID = S.ID_Prijemka " &
+                                           "WHERE S.ID_SkladKarta = @ID ORDER BY S.Deleted_Date DESC, S.ID DESC", Core.NETCore.Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDKarta)
+            Dim dt As New DataTable
+            Using da As New SqlClient.SqlDataAdapter(cm)
+                da.Fill(dt)
+            End Using
+            IxleZaGrid1.DataSource = dt
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+        Finally
+            Core.NETCore.Database.Close(cm)
+        End Try
+    End Sub
+End Class

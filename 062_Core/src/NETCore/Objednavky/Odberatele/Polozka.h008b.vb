@@ -1,0 +1,29 @@
+Imports System.Data.SqlClient
+Namespace NETCore.Objednavky.Odberatele
+''' <summary>Polozka objednavky odberatele: cleny, ktere vola prehled rezervaci (008 Frm_Rezervace).</summary>
+Partial Public Class Polozka
+
+    ''' <summary>Objednavka polozky ID (-1 bez polozky).</summary>
+    Public Shared Function IDObjednavka(ByVal ID As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT ID_Objednavka FROM OBJEDNAVKY_Polozky WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
+            Return If(v > 0, v, -1)
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Odstrani polozku ID z objednavky (Zpravy a Zamek jen predava volajici).</summary>
+    Public Shared Sub Delete(ByVal ID As Integer, ByVal Zpravy As Boolean, ByVal Zamek As Boolean)
+        Dim cm As New SqlCommand("DELETE FROM OBJEDNAVKY_Polozky WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+End Class
+End Namespace
