@@ -36,6 +36,8 @@ Public Class SkladKartyTests
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T008K%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Odberatel)
         Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100008001")
+        Value("DELETE FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=@ID", Produkt)
     End Sub
 
     Private Shared Sub WaitFor(Done As Func(Of Boolean))
@@ -175,6 +177,19 @@ Public Class SkladKartyTests
         Assert.Equal(1.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
         Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi_Dodano FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)))
         Assert.Equal(0.0, CDbl(Value("SELECT Mnozstvi_Expedovat FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)))
+    End Sub
+
+    ''' <summary>
+    ''' With the setting to update the price on delivery (100008001), the detail ticks its option and
+    ''' the delivery note takes the product's counter price (150) instead of the order's (120).
+    ''' </summary>
+    <Fact>
+    Public Sub Expedice_UpdatedPriceTakesCounterPrice()
+        Value("INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (100008001, '1')")
+        Value("INSERT INTO SKLAD_Produkty_Ceny (ID_Produkt, ID_Hladina, ID_Area, Cena_Prodejni) VALUES (@ID, 0, -1, 150)", Produkt)
+        ObjednavkaKExpedici(2)
+        Expedovat()
+        Assert.Equal(150.0, CDbl(Value("SELECT Cena_MJ_PoSleve FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID", Karta)))
     End Sub
 
     ''' <summary>An item to dispatch beyond the stock (5 against 4 on the card) stops the delivery note.</summary>
