@@ -7,5 +7,8 @@ Public Enum TypObjednavky
     Prijata = 1
     Odberatel = 1
     Vydana = 2
+    Obj_odberatele = 1
+    Odberatelská = 1
+    ObjednanoDodavatel = 2
 End Enum
 End Namespace

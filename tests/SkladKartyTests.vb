@@ -1,0 +1,203 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' 008 Sklad's screens on the SQL Server stand-in: SKLAD_PODKARTY, the stock-card list of the
+''' session's warehouse (frmList_Karty: stock, reservations, what is free; a card deleted only
+''' without movements), and EXPEDICE, the dispatch preparation
+''' (PripravaVydeje with the order list pv_Objednavky and the order detail pv_Detail), which issues
+''' a customer order's items to be dispatched on a delivery note (Core Warehouse.Vydejka.CreateFromOrder).
+''' </summary>
+<Collection("Start")>
+Public Class SkladKartyTests
+    Implements IDisposable
+
+    Private ReadOnly Odberatel As Integer
+    Private ReadOnly Produkt As Integer
+    Private ReadOnly Karta As Integer
+    Private Objednavka As Integer = -1
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, ID_Mena) VALUES (N'T008K odběratel', 1); SELECT SCOPE_IDENTITY()"))
+        Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T008K-1', 1); SELECT SCOPE_IDENTITY()"))
+        Karta = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO) VALUES (1, @ID, 4); SELECT SCOPE_IDENTITY()", Produkt))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM DOKLADY_Prijemky WHERE ID IN (SELECT ID_Prijemka FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID)", Karta)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID", Karta)
+        Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)
+        Value("DELETE FROM OBJEDNAVKY WHERE ID=@ID", Objednavka)
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt=@ID", Produkt)
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T008K%'")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Odberatel)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100008001")
+        Value("DELETE FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=@ID", Produkt)
+    End Sub
+
+    Private Shared Sub WaitFor(Done As Func(Of Boolean))
+        Dim Until = Now.AddSeconds(60)
+        Do Until Done() OrElse Now > Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(Done())
+    End Sub
+
+    ''' <summary>Answers each message box with Answer while Action runs.</summary>
+    Private Shared Sub Answering(Answer As DialogResult, Action As Action)
+        Using Tick As New Timer With {.Interval = 150}
+            AddHandler Tick.Tick, Sub()
+                                      Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                      If f IsNot Nothing Then f.DialogResult = Answer
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+    End Sub
+
+    ''' <summary>Opens SKLAD_PODKARTY as 020's MainForm.RunModuleInternal does (right 137, frmList_Karty).</summary>
+    Private Shared Function SeznamKaret() As IxleZa.Sklad.frmList_Karty
+        Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(137))
+        Dim F As New IxleZa.Sklad.frmList_Karty With {.ModuleKey = "SKLAD_PODKARTY"}
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    Private Shared Function Radek(Grd As Core.IxleZaGrid, ID As Integer) As UltraGridRow
+        Return Grd.Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) CInt(r.Cells("ID").Value) = ID)
+    End Function
+
+    ''' <summary>SKLAD_PODKARTY lists the card with its stock, reservation and what is free.</summary>
+    <Fact>
+    Public Sub SkladPodkarty_ListsCardsOfWarehouse()
+        Value("UPDATE SKLAD_Karty SET MJ_Rezervace=1 WHERE ID=@ID", Karta)
+        Using F = SeznamKaret()
+            Dim Grd = Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1")
+            WaitFor(Function() Radek(Grd, Karta) IsNot Nothing)
+            Dim R = Radek(Grd, Karta)
+            Assert.Equal("T008K-1", CStr(R.Cells("Kod_Zbozi").Value))
+            Assert.Equal(4.0, CDbl(R.Cells("MJ_Skladem").Value))
+            Assert.Equal(3.0, CDbl(R.Cells("MJ_Dispozice").Value))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' SKLAD_PODKARTY's Edit opens the stock card (through PCLKarty, as MapClasses hands it to Core):
+    ''' its code, stock, what is free and, on its movements tab, the item a dispatch issued from it.
+    ''' </summary>
+    <Fact>
+    Public Sub SkladPodkarty_OpensStockCardWithMovements()
+        Core.NETCore.Warehouse.SkladoveKarty.Karta.SetNew(IxleZa.Sklad.PCLKarty.GetNew)
+        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        ObjednavkaKExpedici(1)
+        Expedovat()
+        Using F = SeznamKaret()
+            Dim Grd = Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1")
+            WaitFor(Function() Radek(Grd, Karta) IsNot Nothing)
+            Radek(Grd, Karta).Selected = True
+            ClickTool(F, "Edit")
+        End Using
+        Using K = Application.OpenForms.OfType(Of IxleZa.Sklad.frmSkladovaKarta).Last
+            Assert.Equal("T008K-1", Find(Of Control)(K, "lblKodProduktu").Text)
+            Assert.Equal(Format(3.0, "#0.0"), Find(Of Control)(K, "Lbl_AktualniMn").Text)
+            Dim Pohyby = Find(Of Core.IxleZaGrid)(Find(Of IxleZa.Sklad.ctlPohyb_Karta)(K, "CtlPohyb_Karta1"), "IxleZaGrid1")
+            Dim Pohyb = Pohyby.Rows.Cast(Of UltraGridRow).Single
+            Assert.Equal(1.0, CDbl(Pohyb.Cells("Mnozstvi_Vydej").Value))
+            Assert.Equal(CStr(Value("SELECT Cislo FROM DOKLADY_Prijemky WHERE ID_Objednavka=@ID", Objednavka)), CStr(Pohyb.Cells("Cislo").Value))
+        End Using
+    End Sub
+
+    ''' <summary>A card with a movement is not deleted; one without movements and stock is, after Yes.</summary>
+    <Fact>
+    Public Sub SkladPodkarty_DeletesOnlyCardWithoutMovements()
+        ObjednavkaKExpedici(1)
+        Expedovat()
+        Dim Prazdna = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO) VALUES (1, @ID, 0); SELECT SCOPE_IDENTITY()", Produkt))
+        Using F = SeznamKaret()
+            Dim Grd = Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1")
+            WaitFor(Function() Radek(Grd, Prazdna) IsNot Nothing)
+            For Each ID In {Karta, Prazdna}
+                Grd.Selected.Rows.Clear()
+                Radek(Grd, ID).Selected = True
+                Answering(DialogResult.Yes, Sub() ClickTool(F, "Delete"))
+            Next
+        End Using
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Karty WHERE ID=@ID", Prazdna)))
+    End Sub
+
+    Private Shared Sub ClickTool(Owner As Control, Key As String)
+        Dim Bar = DirectCast(Owner.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+        GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A customer order in the session's warehouse: 5 ordered at 120, Expedovat to dispatch.</summary>
+    Private Sub ObjednavkaKExpedici(Expedovat As Double)
+        Objednavka = CInt(Value("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, Cislo_Objednavky, ID_Kontakt, ID_Prijemce, ID_Sklad, ID_Stredisko) VALUES (1, GetDate(), 'T008K-OBJ', @ID, @ID, 1, 1); SELECT SCOPE_IDENTITY()", Odberatel))
+        Value("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, Mnozstvi, Mnozstvi_Dodano, Mnozstvi_Expedovat, Cena_MJ_PoSleve) VALUES (@ID, " & Produkt & ", 5, 0, " & Expedovat & ", 120)", Objednavka)
+    End Sub
+
+    ''' <summary>
+    ''' Opens EXPEDICE as 020's MainForm.RunModuleInternal does (right 273, PripravaVydeje), picks the
+    ''' order in the list, leaves the delivery-note print unticked and presses Výdejka.
+    ''' </summary>
+    Private Sub Expedovat()
+        Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(273))
+        Using F As New IxleZa.Sklad.PripravaVydeje With {.ModuleKey = "EXPEDICE"}
+            F.Show()
+            Application.DoEvents()
+            Dim Grd = Find(Of Core.IxleZaGrid)(Find(Of IxleZa.Sklad.pv_Objednavky)(F, "Pv_Objednavky1"), "Grd")
+            Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = Objednavka).Selected = True
+            Dim Detail = Find(Of IxleZa.Sklad.pv_Detail)(F, "Pv_Detail1")
+            Assert.Equal("T008K-OBJ", Find(Of Control)(Detail, "LblCislo").Text)
+            Find(Of CheckBox)(Detail, "chkNabizetTiskVydejky").Checked = False
+            Find(Of Button)(Detail, "BtnVydejka").PerformClick()
+        End Using
+    End Sub
+
+    ''' <summary>EXPEDICE issues the order's 3 pieces to dispatch on a delivery note for the customer.</summary>
+    <Fact>
+    Public Sub Expedice_IssuesOrderItemsOnDeliveryNote()
+        ObjednavkaKExpedici(3)
+        Expedovat()
+        Dim Vydejka = CInt(Value("SELECT ID FROM DOKLADY_Prijemky WHERE ID_Objednavka=@ID", Objednavka))
+        Assert.Equal(Odberatel, CInt(Value("SELECT ID_Dodavatel FROM DOKLADY_Prijemky WHERE ID=@ID", Vydejka)))
+        Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi_Vydej FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", Vydejka)))
+        Assert.Equal(120.0, CDbl(Value("SELECT Cena_MJ_PoSleve FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", Vydejka)))
+        Assert.Equal(1.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+        Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi_Dodano FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)))
+        Assert.Equal(0.0, CDbl(Value("SELECT Mnozstvi_Expedovat FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)))
+    End Sub
+
+    ''' <summary>
+    ''' With the setting to update the price on delivery (100008001), the detail ticks its option and
+    ''' the delivery note takes the product's counter price (150) instead of the order's (120).
+    ''' </summary>
+    <Fact>
+    Public Sub Expedice_UpdatedPriceTakesCounterPrice()
+        Value("INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (100008001, '1')")
+        Value("INSERT INTO SKLAD_Produkty_Ceny (ID_Produkt, ID_Hladina, ID_Area, Cena_Prodejni) VALUES (@ID, 0, -1, 150)", Produkt)
+        ObjednavkaKExpedici(2)
+        Expedovat()
+        Assert.Equal(150.0, CDbl(Value("SELECT Cena_MJ_PoSleve FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID", Karta)))
+    End Sub
+
+    ''' <summary>An item to dispatch beyond the stock (5 against 4 on the card) stops the delivery note.</summary>
+    <Fact>
+    Public Sub Expedice_ShortStockMakesNoDeliveryNote()
+        ObjednavkaKExpedici(5)
+        Expedovat()
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Prijemky WHERE ID_Objednavka=@ID", Objednavka)))
+        Assert.Equal(4.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+    End Sub
+End Class
