@@ -13,18 +13,4 @@ Partial Public Class Objednavka
     End Function
 End Class
 
-''' <summary>Polozka objednavky odberatele (OBJEDNAVKY_Polozky).</summary>
-Public Class Polozka
-    ''' <summary>Objednavka, na ktere polozka je (ID_Objednavka); -1 zadna.</summary>
-    Public Shared Function IDObjednavka(ByVal ID As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(ID_Objednavka,-1) FROM OBJEDNAVKY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Object = cm.ExecuteScalar
-            Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
-        Finally
-            Database.Close(cm)
-        End Try
-    End Function
-End Class
 End Namespace
