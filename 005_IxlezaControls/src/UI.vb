@@ -26,4 +26,8 @@ Public Class UI
             Batch = 0
         End Enum
     End Class
+    ''' <summary>Chyba Ex z metody Method jako prelozena zprava (klic podle textu chyby).</summary>
+    Public Shared Sub MsgErrTranslated(ByVal Ex As Exception, ByVal Method As System.Reflection.MethodBase)
+        MsgboxTranslated(Ex.Message, MsgBoxStyle.Critical, If(Method Is Nothing, Nothing, Method.Name))
+    End Sub
 End Class

@@ -21,7 +21,7 @@ Public Class AX_Prijemka_Polozky
     Public Sub Nacist(ByVal IDPrijemka As Integer, ByVal IDDodavatel As Integer)
         iIDPrijemka = IDPrijemka
         iIDDodavatel = IDDodavatel
-        Dim cm As New SqlClient.SqlCommand("SELECT DOKLADY_Polozky.ID, DOKLADY_Polozky.ID_Produkt, SKLAD_Produkty.Kod, DOKLADY_Polozky.Mnozstvi_Prijem AS Mnozstvi, " &
+        Dim cm As New SqlClient.SqlCommand("SELECT DOKLADY_Polozky.ID, DOKLADY_Polozky.ID_Produkt, SKLAD_Produkty.Kod_Zbozi AS Kod, DOKLADY_Polozky.Mnozstvi_Prijem AS Mnozstvi, " &
                                            "DOKLADY_Polozky.Cena_MJ_Nakupni, DOKLADY_Polozky.Cena_MJ_PoSleve, DOKLADY_Polozky.Cena_Celkem_PoSleve, DOKLADY_Polozky.Poznamka " &
                                            "FROM DOKLADY_Polozky LEFT OUTER JOIN SKLAD_Produkty ON DOKLADY_Polozky.ID_Produkt = SKLAD_Produkty.ID " &
                                            "WHERE DOKLADY_Polozky.ID_Prijemka = @ID ORDER BY DOKLADY_Polozky.ID", Core.NETCore.Database.Connection)

@@ -76,7 +76,7 @@ Public Class Tisk_Prijemka
             Try
                 ' The PDF is only needed for the attachment. Failure to delete it is ignored so it
                 ' cannot abort Print.
-                If IO.File.Exists(NazevPDF) Then IO.File.Delete(NazevPDF)
+                If System.IO.File.Exists(NazevPDF) Then System.IO.File.Delete(NazevPDF)
             Catch
             End Try
         End If
@@ -88,7 +88,7 @@ Public Class Tisk_Prijemka
 
     Private Sub CboDokument_ValueChanged(sender As Object, e As System.EventArgs) Handles CboDokument.ValueChanged
         Try
-            Dim ts As Core.Setting.Structures.PrintDocumentSetting
+            Dim ts As Core.Shared.Setting.Structures.PrintDocumentSetting
             ts = Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
             nm_Kopie.Value = ts.Copies
             Set_Printer(ts.Printer)

@@ -24,6 +24,8 @@ Public Class AX_Doklad
         ' Jmeno, ktere uklada navrhar 052 (AddZaloha).
         FullWithoutPoznamka = Standard
         Vydane_FV = Standard
+        ' Jmeno, ktere uklada navrhar 009 (Prijemka).
+        Single_Row = Standard
     End Enum
 
     Friend WithEvents LblDoklad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

@@ -8,5 +8,19 @@ Public Class GrmGetDoklady
         Pouze_zvolene_typy = 1
         NeZobrazovat = 2
         Vsechny = Vse
+        ' Druhy prijatych dodacich listu (priznaky, ktere si ukladaji navrhare 009).
+        None = 0
+        DodaciListType = 4
+        RezijniDLType = 8
+        NastrojeninstrumentyType = 16
+        NaradiType = 32
+        NaradiDefektType = 64
+        VnitropodnikovyDLType = 128
+        ObjednavkaType = 256
+        NakupPlanType = 512
+        RezijniType = 1024
+        KooperaceDLType = 2048
+        SPSType = 4096
+        ZavadovyListekType = 8192
     End Enum
 End Class

@@ -36,6 +36,38 @@ Namespace Setting
             Return a
         End Function
 
+        ''' <summary>Sklad pro nedodane zbozi z prevodu chyb v dodavce (radek 90000001), -1 neni-li nastaven.</summary>
+        Public Shared ReadOnly Property SkladNedodaneZbozi As Integer
+            Get
+                Return Sklad(90000001)
+            End Get
+        End Property
+
+        ''' <summary>Sklad pro neobjednane zbozi (radek 90000002), -1 neni-li nastaven.</summary>
+        Public Shared ReadOnly Property SkladNeobjednaneZbozi As Integer
+            Get
+                Return Sklad(90000002)
+            End Get
+        End Property
+
+        ''' <summary>Sklad pro poskozene zbozi (radek 90000003), -1 neni-li nastaven.</summary>
+        Public Shared ReadOnly Property SkladPoskozeneZbozi As Integer
+            Get
+                Return Sklad(90000003)
+            End Get
+        End Property
+
+        Private Shared Function Sklad(ByVal ID As Integer) As Integer
+            Dim Cmd As New SqlClient.SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@ID", ID)
+                Dim Hodnota As Integer = CInt(Val(Cmd.ExecuteScalar & ""))
+                Return If(Hodnota > 0, Hodnota, -1)
+            Finally
+                NETCore.Database.Close(Cmd)
+            End Try
+        End Function
+
     End Class
 
 End Namespace

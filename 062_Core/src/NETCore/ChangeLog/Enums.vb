@@ -23,5 +23,7 @@ Public Enum RecordTypes
     NEW_NABIDKY_POLOZKA = 36
     ''' <summary>Polozka zbozi nabidky odberateli (036), s cenou z ceniku.</summary>
     _CeníkPoložky = 37
+    ''' <summary>Skladova prijemka (009, DOKLADY_Prijemky).</summary>
+    Prijemka = 90
 End Enum
 End Namespace

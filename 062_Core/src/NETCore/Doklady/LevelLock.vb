@@ -22,6 +22,8 @@ Public Class LevelLock
         Level4_FormalniSpravnost = 4
         Level6_Zauctovani = 6
         Level7_SchvaleniUhrady = 7
+        ''' <summary>5. uroven: prijem na sklad.</summary>
+        Prijem = 5
     End Enum
 
     Public Shared Function LockState(ByVal IDDoklad As Integer, ByVal Level As LevelLockLevels) As Boolean

@@ -9,5 +9,7 @@ Public Enum TypVazbyDeniku
     Doklady = FinancniCeny
     Doklad = FinancniCeny
     InterniDoklad = FinancniCeny
+    ''' <summary>Skladova prijemka (DOKLADY_Prijemky.ID).</summary>
+    Prijemka = 90
 End Enum
 End Namespace

@@ -3,5 +3,7 @@ Namespace NETCore.ChangeLog.Enums
 Public Enum RecordChangeValueType
     Text = 0
     Cislo = 1
+    ''' <summary>Druh prijmu prijemky (009), zapisovany jako text.</summary>
+    DruhPrijmu = 90
 End Enum
 End Namespace

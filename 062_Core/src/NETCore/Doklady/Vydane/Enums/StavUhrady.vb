@@ -12,5 +12,24 @@ Public Enum StavUhrady
     Uhrazeno = 1
     Uhrazeny = 1
     Vsechny = Vse
+    ' Stavy jako priznaky, jak je sklada navrhar 009 (Prijemka: AX_Doklad.ViewStavUhrady).
+    Nezaplaceno = 2
+    Zaplaceno = 4
+    ZaplacenoCastecne = 8
+    Rezervace = 16
+    StornoRozpracovany = 32
+    StornaNevyuctovana = 64
+    Stornovany = 128
+    PredaneFactoringu = 256
+    RozpracovanoLikvidace = 512
+    UzavrenoLikvidace = 1024
+    PredaneDoCentraly = 2048
+    PredaneDoCentralyCastecne = 4096
+    ZaplacenoCentralou = 8192
+    ZaplacenoCentralouCastecne = 16384
+    Pohledavka = 32768
+    OdlozeneFU = 65536
+    VrazenaFU = 131072
+    Zapocteno = 262144
 End Enum
 End Namespace
