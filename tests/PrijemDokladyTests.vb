@@ -122,4 +122,42 @@ Public Class PrijemDokladyTests
             Assert.Equal(1.0, CDbl(R.Cells("MJ_Poskozeno").Value))
         End Using
     End Sub
+    ''' <summary>
+    ''' The errors list hosted for one received invoice (as its editor hosts it) transfers the
+    ''' damaged goods of received lines to the warehouse chosen for them, once the invoice has
+    ''' passed level 5 (receipt to stock); before that the transfer is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub PRIJATE_DOKL_CHYBY_TransferOfDamagedGoodsNeedsTheReceiptLevel()
+        Value("UPDATE SKLAD_Karty SET MJ_FIFO=5 WHERE ID=@ID", IDKarta1)
+        Dim IDSklad = CInt(Value("INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Stredisko, Number, Name) VALUES (1, N'POS', N'Poškozené') SELECT SCOPE_IDENTITY()"))
+        Try
+            Dim IDDoklad = Faktura()
+            Dim IDPolozka = CInt(Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Produkt, ID_SkladKarta, PrijmutoNaSklad, Mnozstvi_Prijem) VALUES (@ID, " & IDProdukt1 & ", " & IDKarta1 & ", 1, 5) SELECT SCOPE_IDENTITY()", IDDoklad))
+            Value("INSERT INTO DOKLADY_Prejimka (ID_Doklad, ID_Polozka, ID_Produkt, MJ_Fakturace, MJ_Dodano, MJ_Rozdil, MJ_Poskozeno) VALUES (" & IDDoklad & ", @ID, " & IDProdukt1 & ", 5, 5, 0, 2)", IDPolozka)
+            Using F As New FrmChyby
+                F.Show()
+                Application.DoEvents()
+                Dim Chyby = Find(Of Prijem_Chyby)(F, "Prijem_Chyby1")
+                Chyby.iIDDoklad = IDDoklad
+                Dialogy(Sub() Nastroj(Chyby, "Prevod"), Odpoved(DialogResult.OK))
+                Assert.Equal(5.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", IDKarta1)))
+                Value("UPDATE DOKLADY SET Podpis_LEVEL5=1 WHERE ID=@ID", IDDoklad)
+                Dialogy(Sub() Nastroj(Chyby, "Prevod"),
+                        Sub(Dlg)
+                            Find(Of CheckBox)(Dlg, "chkPoskozene").Checked = True
+                            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboPoskozene").Value = IDSklad
+                            Klik(Find(Of Control)(Dlg, "BtnOK"))
+                        End Sub, Odpoved(DialogResult.OK))
+            End Using
+            Assert.Equal(3.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", IDKarta1)))
+            Assert.Equal(2.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID_Sklad=@ID AND ID_Produkt=" & IDProdukt1, IDSklad)))
+            Assert.Equal(1, CInt(Value("SELECT Prevedeno_B FROM DOKLADY_Prejimka WHERE ID_Polozka=@ID", IDPolozka)))
+        Finally
+            Value("DELETE FROM DOKLADY_Prevody_Polozky WHERE Z_ID_SkladKarta=@ID", IDKarta1)
+            Value("DELETE FROM DOKLADY_Prevody WHERE ID_SkladCil=@ID", IDSklad)
+            Value("DELETE FROM SKLAD_Karty WHERE ID_Sklad=@ID", IDSklad)
+            Value("DELETE FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", IDSklad)
+        End Try
+    End Sub
 End Class
