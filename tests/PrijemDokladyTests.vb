@@ -32,6 +32,7 @@ Public Class PrijemDokladyTests
         For Each F In Application.OpenForms.Cast(Of Form).ToList()
             If TypeOf F Is frmList_Prijemky OrElse TypeOf F Is FrmChyby Then F.Dispose()
         Next
+        Value("DELETE FROM UCTO_Denik WHERE ID_Prijemka IN (SELECT ID FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID)", IDDodavatel)
         Value("DELETE FROM SYSTEM_ChangeLog WHERE RecordType=90 AND ID_Record IN (SELECT ID FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID)", IDDodavatel)
         Value("DELETE FROM DOKLADY_Prejimka WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID)", IDDodavatel)
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", IDDodavatel)
@@ -43,7 +44,7 @@ Public Class PrijemDokladyTests
     End Sub
 
     <Fact>
-    Public Sub PRIJEMKY_ReceiptWindowShowsTwoItemsAndSavesNoteAndKind()
+    Public Sub PRIJEMKY_ReceiptWindowShowsItemsAndEntriesAndSavesNoteAndKind()
         Dim ID = Core.NETCore.Warehouse.Prijemka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDDodavatel, -1, Core.NETCore.Warehouse.Enums.DruhPrijmu.BeznyPrijem, Date.Today)
         Core.NETCore.Warehouse.Prijemka.CreateItem(ID, IDProdukt1, IDKarta1, 1, 3, "", 20, 20, 0)
         Core.NETCore.Warehouse.Prijemka.CreateItem(ID, IDProdukt2, IDKarta2, 1, 4, "", 5, 5, 0)
@@ -61,13 +62,22 @@ Public Class PrijemDokladyTests
             R.Selected = True
             Grd.ActiveRow = R
             Dim Polozky As Integer = 0
+            Dim Zapisy As List(Of String) = Nothing
+            ' The receipt's journal entry, which its window's accounting button lists.
+            Value("INSERT INTO UCTO_Denik (Datum, Text, ID_Prijemka, ID_Doklad) VALUES (getdate(), N'Příjem zboží', @ID, -1)", ID)
             Dialogy(Sub() Nastroj(Seznam, "Edit"),
                     Sub(Dlg)
                         Polozky = Find(Of UltraGrid)(Find(Of Control)(Dlg, "AX_Prijemka_Polozky1"), "Grd").Rows.Count
                         Find(Of Ixleza.Controls.ITextEditor)(Dlg, "TxtPoznamka").Text = "Dodáno ráno"
                         Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboDruhPrijmu").Value = 12
+                        Klik(Find(Of Control)(Dlg, "btnUctovani"))
                         DirectCast(Dlg, Ixleza.Controls.NForm).ConfirmDialog()
+                    End Sub,
+                    Sub(Likvidace)
+                        Zapisy = Likvidace.Controls.OfType(Of Core.NETCore.Accounting.GUI.Ucto_Denik_Likvidace).Single().Grd.Rows.Cast(Of UltraGridRow).Select(Function(x) x.Cells("Text").Value.ToString).ToList()
+                        Likvidace.Close()
                     End Sub)
+            Assert.Equal({"Příjem zboží"}, Zapisy)
             Assert.Equal(2, Polozky)
         End Using
         Assert.Equal("Dodáno ráno", Value("SELECT Poznamka FROM DOKLADY_Prijemky WHERE ID=@ID", ID).ToString)

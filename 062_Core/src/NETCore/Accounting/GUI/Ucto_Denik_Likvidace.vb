@@ -17,7 +17,8 @@ Public Class Ucto_Denik_Likvidace
 
     Public Sub Nacist(ByVal ID As Integer, ByVal Typ As Enums.TypVazbyDeniku)
         Dim t As New DataTable
-        Dim a As New SqlDataAdapter(Dotaz(), NETCore.Database.Connection)
+        ' Zapisy prijemky nesou jeji ID v UCTO_Denik.ID_Prijemka.
+        Dim a As New SqlDataAdapter(If(Typ = Enums.TypVazbyDeniku.Prijemka, Dotaz().Replace("ID_Doklad=@ID", "ID_Prijemka=@ID"), Dotaz()), NETCore.Database.Connection)
         a.SelectCommand.Parameters.AddWithValue("@ID", ID)
         a.Fill(t)
         NETCore.Database.Close(a)
