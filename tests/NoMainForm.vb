@@ -18,4 +18,31 @@ Public Class NoMainForm
     Public Sub AddForm(f As Ixleza.Controls.IForm) Implements Core.NETCore.UserInterface.IMainForm.AddForm
         f.Show()
     End Sub
+    ''' <summary>No test opens a module by its key through this double; the start steps do nothing.</summary>
+    Public Sub RunModule(Key As String) Implements Core.NETCore.UserInterface.IMainForm.RunModule
+    End Sub
+    Public Sub RunModule(Key As String, NewWindow As Boolean) Implements Core.NETCore.UserInterface.IMainForm.RunModule
+    End Sub
+    Public Sub ActivateForm(Type As Type) Implements Core.NETCore.UserInterface.IMainForm.ActivateForm
+    End Sub
+    Public Function ExistsFormType(Type As Type) As Boolean Implements Core.NETCore.UserInterface.IMainForm.ExistsFormType
+        Return False
+    End Function
+    Public Sub CancelCurrentOperation() Implements Core.NETCore.UserInterface.IMainForm.CancelCurrentOperation
+    End Sub
+    Public ReadOnly Property GetMenuTree As Ixleza.Controls.IExplorerBar Implements Core.NETCore.UserInterface.IMainForm.GetMenuTree
+    Public Sub Load_HlavniNabidka() Implements Core.NETCore.UserInterface.IMainForm.Load_HlavniNabidka
+    End Sub
+    Public Sub Load_StrediskaSklady() Implements Core.NETCore.UserInterface.IMainForm.Load_StrediskaSklady
+    End Sub
+    Public Sub Load_VisualStyles() Implements Core.NETCore.UserInterface.IMainForm.Load_VisualStyles
+    End Sub
+    Public Sub Load_Favorites() Implements Core.NETCore.UserInterface.IMainForm.Load_Favorites
+    End Sub
+    Public Sub Load_InterfaceSetting() Implements Core.NETCore.UserInterface.IMainForm.Load_InterfaceSetting
+    End Sub
+    Public Sub Load_Communicator() Implements Core.NETCore.UserInterface.IMainForm.Load_Communicator
+    End Sub
+    Public Sub Load_Welcome() Implements Core.NETCore.UserInterface.IMainForm.Load_Welcome
+    End Sub
 End Class

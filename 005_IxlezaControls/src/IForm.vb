@@ -228,6 +228,9 @@ Public Class IForm
         _exclusivewithinform
         ''' <summary>Toolbar and all tabs within current "main tab" are | allowed.</summary>
         _exclusivewithinformNoSwitch = 9
+        ' Jmena z 020 (prihlasovaci okno a jeho designer).
+        Level2 = _exclusivewithinform
+        Containment = _exclusivewithinformNoSwitch
     End Enum
 
     Public Property Exclusive As ExclusivityLevel = ExclusivityLevel._base

@@ -108,6 +108,10 @@ Public Class IFormButton
         ' Jmena z designeru casti Ceny (043).
         Office = Blue
         OfficeOrange = Blue
+        ' Jmena z designeru 020.
+        Office2007Blue = Blue
+        Office2007Black = Silver
+        Office2010Black = Silver
     End Enum
 
     Public Enum ButtonState

@@ -89,7 +89,7 @@ Partial Public Class MainForm
     Public Sub Load_VisualStyles() Implements IMainForm.Load_VisualStyles
         AppStyling.GetStyleList(toolbarNavigation.Tools("vStyle"))
     End Sub
-    Public Sub Load_Favorites()
+    Public Sub Load_Favorites() Implements IMainForm.Load_Favorites
         MainFormFavorites1.initfavorites()
 
         Dim tmpToolButton As Global.Infragistics.Win.UltraWinToolbars.ButtonTool
@@ -158,7 +158,7 @@ Partial Public Class MainForm
         pBar.Tools.AddTool("mnSettingFavorites")
         pBar.Tools("mnSettingFavorites").InstanceProps.IsFirstInGroup = True
     End Sub
-    Public Sub Load_InterfaceSetting()
+    Public Sub Load_InterfaceSetting() Implements IMainForm.Load_InterfaceSetting
         Try
             ' The menu tree and the menu panel are mutually exclusive; exactly one of them is
             ' visible.
@@ -222,14 +222,14 @@ Partial Public Class MainForm
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
     End Sub
-    Public Sub Load_Communicator()
+    Public Sub Load_Communicator() Implements IMainForm.Load_Communicator
         CtlSystemMessages1.InitControl()
         CtlSystemMessages2.InitControl()
 
         ' The e-shop order display is refreshed once the communicator controls are initialised.
         ShowEshopOrders()
     End Sub
-    Public Sub Load_Welcome()
+    Public Sub Load_Welcome() Implements IMainForm.Load_Welcome
         ' The form is created on first use and again after it has been closed, because a disposed
         ' form cannot be shown again.
         If Welcome Is Nothing Then

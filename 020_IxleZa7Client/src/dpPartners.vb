@@ -118,7 +118,7 @@ Public Class dpPartners
         IPaneLabel1.HeaderDescription = TSaver.TranslateObject("Aktualizováno") & " " & Format(Now, "HH:mm:ss (dd.MM.yyyy)")
     End Sub
     Private Sub Grd_OnEdit() Handles Grd.OnEdit
-        Manager.GetInterface.ShowDefaultInterface(Grd.SelectedID("ID_Uzivatel"), Grd.SelectedID("ID_Uzivatel"))
+        Core.NETCore.Manager.Manager.GetInterface.ShowDefaultInterface(Grd.SelectedID("ID_Uzivatel"), Grd.SelectedID("ID_Uzivatel"))
         RaiseEvent UserSelect(Grd.SelectedID)
     End Sub
 

@@ -61,7 +61,15 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Property ContainingControl As Control
         Public Property EditingControl As Control
         Public Property RenderingControl As Control
+        Public Property ApplyOwnerAppearanceToEditingControl As Boolean = True
+        Public Property ApplyOwnerAppearanceToRenderingControl As Boolean = True
+        Public Property EditingControlPropertyName As String
+        Public Property RenderingControlPropertyName As String
+        Public Property EnterEditModeMouseBehavior As EnterEditModeMouseBehavior
     End Class
+    Public Enum EnterEditModeMouseBehavior
+        EnterEditModeAndClick = 0 : EnterEditMode
+    End Enum
 End Namespace
 
 Namespace Infragistics.Win.SupportDialogs.RibbonCustomizationProvider
@@ -103,12 +111,19 @@ End Namespace
 Namespace Infragistics.Win.UltraWinScrollBar
     Public Enum ScrollBarViewStyle
         [Default] = 0 : Standard : Office2007 : VisualStudio2005 : Office2010 : Office2013
+        Flat
     End Enum
     ''' <summary>How scroll bars look; Windows Forms draws its own, the settings are kept.</summary>
     Public Class ScrollBarLook
         Public Property ViewStyle As ScrollBarViewStyle
         Public Property Appearance As New Appearance
         Public Property ScrollBarArrowStyle As Global.Infragistics.Win.UltraWinScrollBar.ScrollBarArrowStyle
+        Public Property ButtonAppearance As New Appearance
+        Public Property ButtonAppearanceHorizontal As New Appearance
+        Public Property ButtonAppearanceVertical As New Appearance
+        Public Property ThumbAppearance As New Appearance
+        Public Property TrackAppearance As New Appearance
+        Public Property MinimumThumbWidth As Integer
     End Class
 End Namespace
 

@@ -37,10 +37,12 @@ Namespace Infragistics.Win.UltraWinDock
             For Each a In areas
                 For Each p In a.Panes.OfType(Of DockableControlPane)()
                     _manager.ControlPanes.Add(p)
+                    p.Manager = _manager : p.DockAreaPane = a
                 Next
                 For Each g In a.Panes.OfType(Of DockableGroupPane)()
                     For Each p In g.Panes.OfType(Of DockableControlPane)()
                         _manager.ControlPanes.Add(p)
+                        p.Manager = _manager : p.DockAreaPane = a
                     Next
                 Next
             Next

@@ -60,6 +60,10 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Public Property EditAppearance As New Appearance
         Public Property CheckedAppearance As New Appearance
         Public Property SelectedHeaderAppearance As New Appearance
+        Public Property NavigationPaneHeaderAppearance As New Appearance
+        Public Property NavigationOverflowButtonAppearance As New Appearance
+        Public Property ScrollButtonAppearance As New Appearance
+        Public Property ScrollButtonHotTrackAppearance As New Appearance
     End Class
     Public Enum ItemDragStyle
         [Default] = 0 : None : WithinGroup : WithinAndAcrossGroups
@@ -83,6 +87,7 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Public Property ShowToolTips As DefaultableBoolean
         Public ReadOnly Property AppearancesSmall As New AppearancesSet
         Public ReadOnly Property AppearancesLarge As New AppearancesSet
+        Public Property NavigationPaneCollapsedGroupAreaText As String
     End Class
     Public Class ItemSettings
         Public Property AllowDragCopy As ItemDragStyle
@@ -556,13 +561,21 @@ Namespace Infragistics.Win.UltraWinDock
         Public Property Pinned As Boolean = True
         Public Sub Activate()
             Control?.Focus()
+            Manager?.OnPaneActivated(Me)
         End Sub
         Public Sub Close()
             Closed = True
+            Manager?.OnPaneShown(Me, False)
         End Sub
         Public Overrides Sub Show()
             Closed = False
+            Manager?.OnPaneShown(Me, True)
         End Sub
+        ''' <summary>The manager that holds the pane (set when it joins the manager's panes).</summary>
+        Friend Property Manager As UltraDockManager
+        ''' <summary>The dock area the pane stands in.</summary>
+        Public Property DockAreaPane As DockAreaPane
+        Public Property MaximumSize As Size
     End Class
 
     Public Class PaneCaptionUIElement
@@ -655,6 +668,8 @@ Namespace Infragistics.Win.UltraWinDock
             Dim pane As DockableControlPane = Nothing
             For Each c In controls
                 pane = New DockableControlPane(c.Name, c.Text, c)
+                pane.Manager = Me
+                pane.DockAreaPane = New DockAreaPane(location, Guid.NewGuid)
                 ControlPanes.Add(pane)
                 Select Case location
                     Case DockedLocation.DockedTop : c.Dock = DockStyle.Top
@@ -669,5 +684,26 @@ Namespace Infragistics.Win.UltraWinDock
         Public Function PaneFromControl(c As Control) As DockableControlPane
             Return ControlPanes.FirstOrDefault(Function(p) p.Control Is c)
         End Function
+        Public Event AfterDockChange As EventHandler(Of PaneEventArgs)
+        Public Event PaneActivate As EventHandler(Of ControlPaneEventArgs)
+        Public Event PaneDeactivate As EventHandler(Of ControlPaneEventArgs)
+        Public Event PaneDisplayed As EventHandler(Of PaneDisplayedEventArgs)
+        Public Event PaneHidden As EventHandler(Of PaneHiddenEventArgs)
+        ''' <summary>A pane of this manager was shown (Show) or closed (Close).</summary>
+        Friend Sub OnPaneShown(pane As DockableControlPane, shown As Boolean)
+            If shown Then
+                RaiseEvent PaneDisplayed(Me, New PaneDisplayedEventArgs(pane))
+            Else
+                RaiseEvent PaneHidden(Me, New PaneHiddenEventArgs(pane))
+            End If
+            RaiseEvent AfterDockChange(Me, New PaneEventArgs(pane))
+        End Sub
+        ''' <summary>A pane of this manager took the focus.</summary>
+        Friend Sub OnPaneActivated(pane As DockableControlPane)
+            For Each p In ControlPanes
+                If p IsNot pane Then RaiseEvent PaneDeactivate(Me, New ControlPaneEventArgs(p))
+            Next
+            RaiseEvent PaneActivate(Me, New ControlPaneEventArgs(pane))
+        End Sub
     End Class
 End Namespace

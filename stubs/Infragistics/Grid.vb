@@ -609,6 +609,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property MinimumCellSize As Size
         Public Property MinimumLabelSize As Size
         Public Property AllowLabelSizing As RowLayoutSizing
+        Public ReadOnly Property CellInsets As New Margins
     End Class
 
     ''' <summary>A column of a band; its settings go onto the DataGridView column that shows it.</summary>

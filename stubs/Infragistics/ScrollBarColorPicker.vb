@@ -8,6 +8,7 @@ Imports System.Windows.Forms
 Namespace Infragistics.Win.UltraWinScrollBar
     Public Enum ScrollBarArrowStyle
         [Default] = 0 : None : BothAtLeftTop : BothAtRightBottom : SeparateAtEnds
+        NextButtonToEnd
     End Enum
 
     ''' <summary>The scroll bar's settings; they act on the Windows Forms scroll bar that holds them.</summary>

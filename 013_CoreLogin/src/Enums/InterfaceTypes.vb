@@ -9,5 +9,9 @@ Public Enum InterfaceTypes
     StandardV9 = 102
     ''' <summary>Okenni rozhrani (jak ho jmenuji objednavky, 053).</summary>
     GUI = Standard
+    ''' <summary>Rozhrani ERP, ktere nastavuje prihlasovaci okno 020 (LoginFormV9).</summary>
+    EnterpriseResourcePlanning = 40
+    ''' <summary>Zabezpecene rozhrani (020 IxlezaAppFramework po spusteni).</summary>
+    INTERFACE_IXLEZA_SECURED = 41
 End Enum
 End Namespace

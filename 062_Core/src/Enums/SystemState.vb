@@ -27,5 +27,11 @@ Public Enum SystemState
     ''' <summary>Program bezi a uzivatel pracuje s daty (052 ctlCeny, ctlPolozkyDokladu), jako AP_WORKING.</summary>
     Running = AP_WORKING
     Selection = AP_WORKING
+    ''' <summary>Program bezi normalne (020 panely), jako AP_WORKING.</summary>
+    Normal = AP_WORKING
+    ''' <summary>Program bezi nad databazi verze 7 (020 panel uloh), jako AP_WORKING.</summary>
+    DBType7 = AP_WORKING
+    ''' <summary>Program jen zobrazuje (020 panel uzivatelu reaguje na udalosti jen v nem).</summary>
+    POUZE_NAHLED = 40
 End Enum
 End Namespace

@@ -66,5 +66,14 @@ Public Class Licence
         Return iSupportIDs.Contains(IDUser)
     End Function
 
+    Private iModules As New List(Of String)
+
+    ''' <summary>
+    ''' True, kdyz licence nabizi modul s danym klicem hlavni nabidky.
+    ''' </summary>
+    Public Function ModuleLicenced(ByVal Key As String) As Boolean
+        Return iModules.Contains(Key)
+    End Function
+
 End Class
 End Namespace

@@ -93,5 +93,14 @@ Public Class UI
         End Try
     End Sub
 
+    ''' <summary>
+    ''' True, kdyz nactena licence nabizi polozku hlavni nabidky s danym klicem. Bez nactene
+    ''' licence neni dostupna zadna.
+    ''' </summary>
+    Public Shared Function GetMainMenuItemAvailability(ByVal Key As String) As Boolean
+        Dim Lic As Licence = CurrentConnection.mdCurrent.Licence
+        Return Lic IsNot Nothing AndAlso Lic.LicenceLoaded AndAlso Lic.ModuleLicenced(Key)
+    End Function
+
 End Class
 End Namespace

@@ -43,5 +43,12 @@ Public Enum Events
     TaskDelete = 4613
     ''' <summary>Pruvodce objednavkami u dodavatelu zalozil objednavky skupin odberatelu (053).</summary>
     Vizualizace_Pruvodce = 5301
+    ''' <summary>Prihlaseni, odhlaseni a zmena stavu uzivatele, jak je jmenuje 020 (panel uzivatelu).</summary>
+    Uzivatel_Prihlasen = UserLogin
+    Uzivatel_Odhlasen = SignOut
+    Uzivatel_Upresnen = UserDetailChanged
+    ''' <summary>Spojeni s databazi ukonceno, resp. obnoveno (020 panel partneru nacte seznam znovu).</summary>
+    SystemEvent_ConnectionShutDown = 42
+    SystemEvent_ConnectionHeartBeat = 43
 End Enum
 End Namespace

@@ -21,5 +21,19 @@ Public Enum EventsPrivate
     EDIAutomaterProtocol = 11
     ''' <summary>Vyhlaseni aktualizace dat (seznam prijemek 009 nacte seznam znovu).</summary>
     VyhlaseniAktualizace = 12
+    ''' <summary>Kosik vyprazdnen (020 oblibene nactou znovu).</summary>
+    Basket_Deleted_Empty = 40
+    ''' <summary>Zmena hlavni nabidky (020 MainFormMenu).</summary>
+    Menu = 41
+    ''' <summary>Pridana oblibena polozka (020 MainFormMenuV9).</summary>
+    FavoritesAdded = 42
+    ''' <summary>Zmena hlavni nabidky (020 ctlMenu).</summary>
+    MainMenuChange = 43
+    ''' <summary>Odhlaseni uzivatele (020 ctlFavoritesV9).</summary>
+    LOGIN_LogOut = 44
+    ''' <summary>Obnoveni modulu (020 dpFavorites).</summary>
+    MngMod_Refresh = 45
+    ''' <summary>Dialog zrusen (020 frmFavoritesManager).</summary>
+    DialogCancel = 46
 End Enum
 End Namespace
