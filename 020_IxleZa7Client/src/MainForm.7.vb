@@ -389,21 +389,5 @@ Partial Public Class MainForm
 
     End Sub
 
-#Region "delegates"
-    Public Delegate Sub FormShow_CallBack(ByVal f As Ixleza.Controls.IForm)
-    Public Delegate Sub FormBringToFront_CallBack(ByVal f As Ixleza.Controls.IForm)
-    Public Delegate Sub SetMDIParent_CallBack(ByVal f As Ixleza.Controls.IForm)
-    Public Delegate Sub FormActivate_CallBack(ByVal f As Ixleza.Controls.IForm)
-
-    Public Delegate Sub SetLabelText_CallBack(ByVal Label As Ixleza.Controls.ILabel, ByVal Text As String)
-    Public Delegate Sub SetLabelImage_CallBack(ByVal Label As Ixleza.Controls.ILabel, ByVal Img As Image)
-
-    Public Delegate Sub SetControlEnabled_CallBack(ByVal Control As Control, ByVal Enabled As Boolean)
-    Public Delegate Sub SetControlVisible_CallBack(ByVal Control As Control, ByVal Visible As Boolean)
-
-    Public Delegate Sub SetProgress_CallBack(ByVal ProgressBar As Infragistics.Win.UltraWinProgressBar.UltraProgressBar, ByVal Max As Integer, ByVal Val As Integer, ByVal Text As String)
-    Public Delegate Sub FormSetText_CallBack(ByVal f As Ixleza.Controls.IForm, ByVal Text As String)
-    Public Delegate Sub FormSetTag_CallBack(ByVal f As Ixleza.Controls.IForm, ByVal Tag As String)
-#End Region
 
 End Class

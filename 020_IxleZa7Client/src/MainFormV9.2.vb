@@ -317,9 +317,13 @@ Partial Public Class MainFormV9
         RunModule("MAIN_SCHEDULER")
     End Sub
 
-    Public Sub RunModule(Key As String)
+    Public Sub RunModule(Key As String) Implements NETCore.UserInterface.IMainForm.RunModule
         ' Passes False and instance 0 to the full overload.
         RunModule(Key, False, 0)
+    End Sub
+
+    Public Sub RunModule(Key As String, NewWindow As Boolean) Implements NETCore.UserInterface.IMainForm.RunModule
+        RunModule(Key, NewWindow, 0)
     End Sub
 
     ''' <summary>

@@ -133,6 +133,8 @@ Namespace Infragistics.Win.UltraWinTabbedMdi
             RaiseEvent TabSelected(Me, New MdiTabEventArgs(t))
             RaiseEvent TabActivated(Me, New MdiTabEventArgs(t))
         End Sub
+        ''' <summary>Raised by no tab strip here: the children's tabs are not drawn.</summary>
+        Public Event InitializeContextMenu As EventHandler(Of MdiTabContextMenuEventArgs)
     End Class
 End Namespace
 
