@@ -231,6 +231,13 @@ Public Class IForm
         ' Jmena z 020 (prihlasovaci okno a jeho designer).
         Level2 = _exclusivewithinform
         Containment = _exclusivewithinformNoSwitch
+        ' Urovne hlavniho okna 020 (MainFormV9): bezne okno, okno jen v ramci sve zalozky, prihlaseni.
+        None = _base
+        MainNormalNoTools = _base
+        MainNormalWithTools = _base
+        AtThisForm = _exclusivewithinform
+        LogginFormExclusive = 40
+        MainLogginForm = 41
     End Enum
 
     Public Property Exclusive As ExclusivityLevel = ExclusivityLevel._base

@@ -28,6 +28,17 @@ Public Class TSaver
         ''' Explicit value, so the others keep 0 to 4.
         ''' </summary>
         _TranslateOnDemand = 9
+        ''' <summary>
+        ''' Rezimy, jak je voli prepinace spusteni programu (020 IxlezaAppFramework): bez prepinace a /tr
+        ''' prekladat, /dtr neprekladat, /str zapisovat neprelozene, /sutr ukazat neprelozene,
+        ''' /wutr prekladat na vyzadani, /tod ukazat prelozene.
+        ''' </summary>
+        TR_Explorer = _Translate
+        TR_None = _Disable
+        TR_ServerUpdate = _WriteUntranslated
+        TR_SemiUpdate = _ShowUntranslated
+        TR_WebUpdate = _TranslateOnDemand
+        TR_CreateOutdays = _ShowTranslated
     End Enum
     Public Shared Property EnableTranslationMode As TranslatorMode = TranslatorMode._Translate
     ''' <summary>

@@ -391,6 +391,10 @@ Public Class PCL
             Weight = 1
             WeightLimit = 2
             RouteName = 3
+            ''' <summary>Jmena z panelu 020 dpRouteInfo (Váha, Limit, Trasa).</summary>
+            byWeight = Weight
+            byLimit = WeightLimit
+            byDate = RouteName
         End Enum
 
         Public ReadOnly Property DataWeightChart(ByVal Sort As SortByColumn) As DataTable

@@ -14,6 +14,9 @@ Public Class ctlSystemMessages
         _ALL = 0
         System = 1
         User = 2
+        ''' <summary>Jmena z hlavniho okna 020: udalosti jsou systemove zpravy, chat zpravy uzivatelu.</summary>
+        [Event] = System
+        Chat = User
     End Enum
 
     Public Sub New()

@@ -14,12 +14,31 @@ Namespace Infragistics.Win.UltraWinTabbedMdi
         Public Property TabSizing As UltraWinTabs.TabSizing
         Public Property ShowCloseButton As DefaultableBoolean
         Public Property TabAreaAppearance As New Appearance
+        Public Property ButtonStyle As UIElementButtonStyle
+        Public Property CloseButtonLocation As UltraWinTabs.TabCloseButtonLocation
+        Public Property MaxTabWidth As Integer
+        Public Property ShowButtonSeparators As DefaultableBoolean
+        Public Property ShowTabListButton As DefaultableBoolean
+        Public Property SpaceAfterTabs As DefaultableInteger
+        Public Property SpaceBeforeTabs As DefaultableInteger
+        Public Property TabButtonStyle As UIElementButtonStyle
+        Public Property TabHeight As Integer
+        Public Property TabPadding As Size
     End Class
     Public Class MdiTabSettings
         Public Property TabAppearance As New Appearance
         Public Property SelectedTabAppearance As New Appearance
         Public Property AllowClose As DefaultableBoolean
+        Public Property ActiveTabAppearance As New Appearance
+        Public Property HotTrackTabAppearance As New Appearance
+        Public Property CloseButtonVisibility As UltraWinTabs.TabCloseButtonVisibility
+        Public Property DisplayFormIcon As DefaultableBoolean
+        Public Property HotTrack As DefaultableBoolean
+        Public Property TabCloseAction As MdiTabCloseAction
     End Class
+    Public Enum MdiTabCloseAction
+        [Default] = 0 : Close : Hide : None
+    End Enum
     Public Class MdiTab
         Friend Sub New(form As Form, manager As UltraTabbedMdiManager)
             Me.Form = form : Me.Manager = manager

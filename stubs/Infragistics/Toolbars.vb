@@ -141,6 +141,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Property MergeOrder As Integer
         Public Property ShowInCustomizer As Boolean = True
         Public Property AllowMultipleInstances As Boolean = True
+        Public Property CustomizerDescription As String
     End Class
 
     ''' <summary>Properties of one place where a tool is shown.</summary>
@@ -260,8 +261,9 @@ Namespace Infragistics.Win.UltraWinToolbars
         End Function
     End Class
 
+    ''' <summary>A button that stays pressed (Checked); a kind of button tool, as the main window (020) treats it.</summary>
     Public Class StateButtonTool
-        Inherits ToolBase
+        Inherits ButtonTool
         Public Sub New(key As String)
             MyBase.New(key)
         End Sub
@@ -364,6 +366,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Property SideStripAppearance As New Appearance
         Public Property SideStripText As String
         Public Property SideStripImagePadding As Integer
+        Public Property ToolDisplayStyle As ToolDisplayStyle
     End Class
 
     Public Class ComboBoxTool
@@ -984,6 +987,8 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Function GetUIElement(toolbar As UltraToolbar) As UIElement
             Return Nothing
         End Function
+        ''' <summary>The back/forward toolbar; its tools are kept, no strip shows it here.</summary>
+        Public ReadOnly Property NavigationToolbar As New NavigationToolbar
     End Class
 
     ''' <summary>The edge of a container where the manager's toolbars of one docked position are shown.</summary>
