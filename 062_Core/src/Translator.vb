@@ -122,4 +122,13 @@ Public Class Translator
         Return "isnull(" & Vyraz & ",0) AS [" & [Alias] & "]"
     End Function
 
+    ''' <summary>
+    ''' Vyraz T-SQL s nazvem typu naplanovane ulohy (GLOBAL_Tasks.IDTaskType: enums_TypyUkolu a
+    ''' TaskSchedullerManager.TypSupplierPriceStatistics) podle hodnoty sloupce Column, pojmenovany Alias.
+    ''' </summary>
+    Public Shared Function TSQLSchedulerTaskType(ByVal Column As String, ByVal [Alias] As String) As String
+        Return "CASE " & Column & " WHEN " & CInt(enums_TypyUkolu.tt_EDI) & " THEN N'EDI' WHEN " & CInt(enums_TypyUkolu.tt_Licence) & " THEN N'Fakturace licencí' " &
+               "WHEN " & NETCore.TaskScheduller.TaskSchedullerManager.TypSupplierPriceStatistics & " THEN N'Statistika nákupních cen' ELSE N'' END as " & [Alias]
+    End Function
+
 End Class

@@ -56,6 +56,9 @@ Namespace Infragistics.UltraChart.Resources.Appearance
         Public Property Fill As Color
         Public Property Stroke As Color
         Public Property StrokeWidth As Integer
+        ''' <summary>Where a gradient fill ends (empty: a plain fill).</summary>
+        Public Property FillStopColor As Color = Color.Empty
+        Public Property FillGradientStyle As Global.Infragistics.UltraChart.Shared.Styles.GradientStyle
     End Class
     Public Class GradientEffect
         Public Property Enabled As Boolean = True
@@ -117,6 +120,12 @@ Namespace Infragistics.Win.UltraWinChart
         Public ReadOnly Property MinorGridLines As New ChartGridLines
         Public ReadOnly Property Margin As New ChartMargin
         Public ReadOnly Property ScrollScale As New ChartScrollScale
+        Public ReadOnly Property StripLines As New ChartStripLines
+    End Class
+    ''' <summary>Bands drawn across an axis; their paint is kept.</summary>
+    Public Class ChartStripLines
+        Public Property PE As PaintElement
+        Public Property Visible As Boolean
     End Class
     Public Class ChartAxes
         Public Property BackColor As Color
@@ -309,6 +318,7 @@ Namespace Infragistics.Win.UltraWinChart
             End If
             Dim Points = Series()
             If Points.Count = 0 Then
+                If iDataSource IsNot Nothing Then RaiseEvent InvalidDataReceived(Me, New Global.Infragistics.UltraChart.Shared.Events.ChartDataInvalidEventArgs(EmptyChartText))
                 If EmptyChartText.Length > 0 Then g.DrawString(EmptyChartText, Font, Brushes.Gray, 4, Top)
                 Exit Sub
             End If
@@ -354,9 +364,18 @@ Namespace Infragistics.Win.UltraWinChart
             For i As Integer = 0 To Points.Count - 1
                 For s As Integer = 0 To Points(i).Value.Length - 1
                     Dim h As Single = CSng(Math.Max(0, Points(i).Value(s)) / Max * Area.Height)
-                    Using br As New SolidBrush(SeriesColor(s, n))
-                        g.FillRectangle(br, Area.Left + GroupW * i + GroupW * 0.1F + ColW * s, Area.Bottom - h, ColW, h)
-                    End Using
+                    Dim Item As New Global.Infragistics.UltraChart.Core.Primitives.Primitive(New Global.Infragistics.UltraChart.Core.Primitives.DataPoint(Points(i).Key), Points(i).Value(s), SeriesColor(s, n))
+                    RaiseEvent ChartDrawItem(Me, New Global.Infragistics.UltraChart.Shared.Events.ChartDrawItemEventArgs(Item))
+                    Dim Col As New RectangleF(Area.Left + GroupW * i + GroupW * 0.1F + ColW * s, Area.Bottom - h, ColW, h)
+                    If h > 0 AndAlso Not Item.PE.FillStopColor.IsEmpty Then
+                        Using br As New System.Drawing.Drawing2D.LinearGradientBrush(Col, Item.PE.Fill, Item.PE.FillStopColor, System.Drawing.Drawing2D.LinearGradientMode.Vertical)
+                            g.FillRectangle(br, Col)
+                        End Using
+                    Else
+                        Using br As New SolidBrush(Item.PE.Fill)
+                            g.FillRectangle(br, Col)
+                        End Using
+                    End If
                 Next
             Next
         End Sub
@@ -397,7 +416,8 @@ Namespace Infragistics.Win.UltraWinChart
                 For s As Integer = 0 To Points(i).Value.Length - 1
                     Dim y As Single = CSng(Area.Bottom - Points(i).Value(s) / Max * Area.Height)
                     If Math.Abs(Area.Left + StepX * i - p.X) <= 6 AndAlso Math.Abs(y - p.Y) <= 6 Then
-                        Return New Global.Infragistics.UltraChart.Shared.Events.ChartDataEventArgs(Points(i).Key, Names(s), Points(i).Value(s))
+                        Return New Global.Infragistics.UltraChart.Shared.Events.ChartDataEventArgs(Points(i).Key, Names(s), Points(i).Value(s)) With {
+                            .Primitive = New Global.Infragistics.UltraChart.Core.Primitives.Primitive(New Global.Infragistics.UltraChart.Core.Primitives.DataPoint(Points(i).Key), Points(i).Value(s), ColorModel.ColorBegin)}
                     End If
                 Next
             Next
@@ -427,5 +447,9 @@ Namespace Infragistics.Win.UltraWinChart
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
+        ''' <summary>Raised for each column before it is drawn (its fill may be changed).</summary>
+        Public Event ChartDrawItem As EventHandler(Of Global.Infragistics.UltraChart.Shared.Events.ChartDrawItemEventArgs)
+        ''' <summary>Raised when the bound data holds nothing to draw.</summary>
+        Public Event InvalidDataReceived As EventHandler(Of Global.Infragistics.UltraChart.Shared.Events.ChartDataInvalidEventArgs)
     End Class
 End Namespace

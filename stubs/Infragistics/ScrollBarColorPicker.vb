@@ -85,6 +85,8 @@ Namespace Infragistics.UltraChart.Shared.Events
         Public ReadOnly Property RowLabel As String
         Public ReadOnly Property ColumnLabel As String
         Public ReadOnly Property DataValue As Double
+        ''' <summary>The drawn item of the point.</summary>
+        Public Property Primitive As Global.Infragistics.UltraChart.Core.Primitives.Primitive
     End Class
     Public Delegate Sub ChartDataEventHandler(sender As Object, e As ChartDataEventArgs)
 End Namespace

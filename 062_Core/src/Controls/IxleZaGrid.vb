@@ -956,4 +956,11 @@ Public Class IxleZaGrid
     Public Sub LoadData(ByVal SQL As String, ByVal SQLChild As String)
         LoadDataAsyncMultiBand(SQL, SQLChild, "ID", "ID_PolozkaZdroj")
     End Sub
+    ''' <summary>Obnovi radky se vsemi danymi ID (jako RefreshRows pro kazde z nich).</summary>
+    Public Sub RefreshRows(ByVal IDs As List(Of Integer), ByVal Mode As IxlezaGridAsyncUpdater.RowRefreshMode, ByVal SelectRow As Boolean)
+        For Each ID As Integer In IDs
+            RefreshRows(ID, Mode, SelectRow)
+        Next
+    End Sub
+
 End Class
