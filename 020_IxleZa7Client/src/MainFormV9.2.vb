@@ -122,23 +122,23 @@ Partial Public Class MainFormV9
         If Me.IsDisposed Then Exit Sub
 
         Select Case IDEvent
-            Case Events.Enums.EventsPrivate.StrediskaSkladyChanged
+            Case NETCore.Events.Enums.EventsPrivate.StrediskaSkladyChanged
                 Refresh_Stredisko()
                 Refresh_Sklad()
 
             ' A branch change reloads the whole warehouse list rather than only refreshing the
             ' selected warehouse.
-            Case Events.Enums.EventsPrivate.StrediskaChanged
+            Case NETCore.Events.Enums.EventsPrivate.StrediskaChanged
                 Refresh_Stredisko()
                 Load_Sklady()
 
-            Case Events.Enums.EventsPrivate.SkladyChanged
+            Case NETCore.Events.Enums.EventsPrivate.SkladyChanged
                 Refresh_Sklad()
 
-            Case Events.Enums.EventsPrivate.UserFavoritesChanged
+            Case NETCore.Events.Enums.EventsPrivate.UserFavoritesChanged
                 Load_Favorites()
 
-            Case Events.Enums.EventsPrivate.PermissionChanged
+            Case NETCore.Events.Enums.EventsPrivate.PermissionChanged
 
             Case Else
 
@@ -152,33 +152,33 @@ Partial Public Class MainFormV9
     Private Sub SystemEvents_GlobalEventHandled(ByVal IDEvent As Events.Enums.Events, ByVal ReceiveType As Events.Enums.EventReceiveType) Handles SystemEvents.GlobalEventHandled
 
         Select Case IDEvent
-            Case Events.Enums.Events.MessagesNew
+            Case NETCore.Events.Enums.Events.MessagesNew
                 InitMessageCenter()
 
-            Case Events.Enums.Events.MessageNew
+            Case NETCore.Events.Enums.Events.MessageNew
                 InitMessageCenter()
 
-            Case Events.Enums.Events.MessageRead
+            Case NETCore.Events.Enums.Events.MessageRead
                 InitMessageCenter()
 
-            Case Events.Enums.Events.ConnectionLost
+            Case NETCore.Events.Enums.Events.ConnectionLost
                 ' The status bar identifies the connection as server name and database name
                 ' joined by a dot.
                 ImdiFormStatusBar1.SetSystemOffLine(CurrentConnection.mdCurrent.ConnectFile.DBServerName & "." & CurrentConnection.mdCurrent.ConnectFile.DBDatabaseName)
 
-            Case Events.Enums.Events.ConnectionRestored
+            Case NETCore.Events.Enums.Events.ConnectionRestored
                 ImdiFormStatusBar1.SetSystemOnline(CurrentConnection.mdCurrent.ConnectFile.DBServerName & "." & CurrentConnection.mdCurrent.ConnectFile.DBDatabaseName)
 
-            Case Events.Enums.Events.REMOTE_CommandReceive, Events.Enums.Events.REMOTE_CheckUpdateObjednavkyDetailOdberatele
+            Case NETCore.Events.Enums.Events.REMOTE_CommandReceive, NETCore.Events.Enums.Events.REMOTE_CheckUpdateObjednavkyDetailOdberatele
 
-            Case Events.Enums.Events.EshopOrderReceived
+            Case NETCore.Events.Enums.Events.EshopOrderReceived
                 ' The e-shop order dialog opens only when the current user's setting enables
                 ' it.
                 If Settings.User.Orders.ShowDialogOnEshopOrderReceived(CurrentConnection.mdCurrent.User.ID) Then
                     Objednavka.GetInterface.UIShowEshopOrderDialog()
                 End If
 
-            Case Events.Enums.Events.WorkingDayOpened
+            Case NETCore.Events.Enums.Events.WorkingDayOpened
 
             Case Else
 

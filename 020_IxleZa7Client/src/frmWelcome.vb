@@ -79,7 +79,7 @@ Public Class frmWelcome
         If Me.IsDisposed Then Exit Sub
         'Urcuje kod události
         Select Case IDEvent
-            Case Events.Enums.Events.SKLADM_AKCE_REFRESHPANELU
+            Case Core.NETCore.Events.Enums.Events.SKLADM_AKCE_REFRESHPANELU
                 NacistAkce()
         End Select
     End Sub

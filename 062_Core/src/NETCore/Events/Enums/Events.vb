@@ -50,5 +50,26 @@ Public Enum Events
     ''' <summary>Spojeni s databazi ukonceno, resp. obnoveno (020 panel partneru nacte seznam znovu).</summary>
     SystemEvent_ConnectionShutDown = 42
     SystemEvent_ConnectionHeartBeat = 43
+    ''' <summary>Spojeni ztraceno, resp. obnoveno, jak je jmenuje hlavni okno 020 (MainForm, MainFormV9).</summary>
+    SystemOffLine = SystemEvent_ConnectionShutDown
+    ConnectionLost = SystemEvent_ConnectionShutDown
+    SystemOnline = SystemEvent_ConnectionHeartBeat
+    ConnectionRestored = SystemEvent_ConnectionHeartBeat
+    ''' <summary>Zpravy komunikatoru, jak je jmenuje MainFormV9.</summary>
+    MessagesNew = NewMessage
+    MessageNew = NewMessage
+    MessageRead = EventUserNMessageRead_DoRefreshUI
+    ''' <summary>Prijata objednavka z e-shopu (hlavni okno 020 ukaze dialog objednavky).</summary>
+    EshopOrderReceived = 40
+    Eshop_Order_Received = EshopOrderReceived
+    ''' <summary>Prijata objednavka pres EDI.</summary>
+    EdiOrderReceive = 44
+    ''' <summary>Vzdaleny povel klientovi; kontrola detailu objednavek odberatelu (MainFormV9).</summary>
+    REMOTE_CommandReceive = 45
+    REMOTE_CheckUpdateObjednavkyDetailOdberatele = 46
+    ''' <summary>Zmena cenovych akci skladu (uvodni stranka 020 obnovi panel akci).</summary>
+    SKLADM_Akce_RefreshPanelu = 47
+    ''' <summary>Otevren pracovni den (MainFormV9).</summary>
+    WorkingDayOpened = 48
 End Enum
 End Namespace

@@ -35,5 +35,25 @@ Public Enum EventsPrivate
     MngMod_Refresh = 45
     ''' <summary>Dialog zrusen (020 frmFavoritesManager).</summary>
     DialogCancel = 46
+    ''' <summary>Zmena strediska, skladu nebo obou v hlavnim okne 020 (MainFormV9; MainForm je jmenuje changeStredisko, changeSklad).</summary>
+    StrediskaSkladyChanged = 47
+    StrediskaChanged = 48
+    SkladyChanged = 49
+    changeStredisko = StrediskaChanged
+    changeSklad = SkladyChanged
+    ''' <summary>Zmena oblibenych polozek uzivatele (MainFormV9; MainForm: ReloadOblibeneNabidky).</summary>
+    UserFavoritesChanged = 140
+    ReloadOblibeneNabidky = UserFavoritesChanged
+    ''' <summary>Zmena opravneni (MainFormV9; MainForm: povoleni zmeny strediska).</summary>
+    PermissionChanged = 141
+    Users_PovolitZmenuStrediska_Changed = PermissionChanged
+    ''' <summary>Rezim kontaktniho centra strediska zapnut, resp. zrusen (MainForm).</summary>
+    Stredisko_SetCCMode = 142
+    Stredisko_ResetCCMode = 143
+    ''' <summary>Prislo potvrzeni povelu SMS (MainForm).</summary>
+    Global_PrisloPotvrzeniPovelSmsouboru = 144
+    ''' <summary>Prepnout komunikator na verejny chat, resp. na zpravy (MainForm).</summary>
+    SwitchToPublicChat = 145
+    SwitchToMessages = 146
 End Enum
 End Namespace
