@@ -924,6 +924,8 @@ Public Class IFormMainBar
         ' 008's import designers: no preset range.
         Normal = 0
         StartCurrentMonth = CurrentMonth
+        ' Jmeno z uvodni stranky 020 (frmWelcome): rozsah zadany rucne.
+        ManualSet = 0
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -97,6 +97,10 @@ Public Class IMDISplitterVertical : Inherits UltraSplitter : Implements IDocking
         NoCorner
         MainMenuBG
         InactiveTab
+        ' Jmena z hlavniho okna 020 (MainFormV9): bez zalozek vyplneny roh, se zalozkami roh zalozky.
+        Top = NoCorner
+        Filled = MainMenuBG
+        ImageSelect = InactiveTab
     End Enum
 
     Private iCornerType As CornerTypes

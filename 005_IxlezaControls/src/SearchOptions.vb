@@ -81,4 +81,6 @@ Public Enum SearchOptions
     Anywhere = Contains
     ' Rucni fakturace vydejek (052): hledani v celem textu.
     Conatining = Contains
+    ' Uvodni stranka 020 (frmWelcome): hledani v popisu, kdekoli v textu.
+    Description = Contains
 End Enum

@@ -88,6 +88,7 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Public ReadOnly Property AppearancesSmall As New AppearancesSet
         Public ReadOnly Property AppearancesLarge As New AppearancesSet
         Public Property NavigationPaneCollapsedGroupAreaText As String
+        Public Property MaxLines As Integer
     End Class
     Public Class ItemSettings
         Public Property AllowDragCopy As ItemDragStyle

@@ -72,5 +72,18 @@ Public Class Stredisko
             Return Nazev(ID, False)
         End Get
     End Property
+
+    ''' <summary>Cislo strediska (PROVOZOVNY_CIS_Strediska.Number); "" kdyz stredisko neni.</summary>
+    Public Shared ReadOnly Property CisloStrediska(ByVal ID As Integer) As String
+        Get
+            Dim cm As New SqlCommand("SELECT Number FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", ID)
+                Return Trim(cm.ExecuteScalar() & "")
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+    End Property
 End Class
 End Namespace

@@ -58,5 +58,12 @@ Public Class Sklady
             Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>Cislo skladu, jak ho jmenuje hlavni okno 020 (Number).</summary>
+    Public Shared ReadOnly Property CisloSkladu(ByVal ID As Integer) As String
+        Get
+            Return Number(ID)
+        End Get
+    End Property
 End Class
 End Namespace

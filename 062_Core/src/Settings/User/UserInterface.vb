@@ -34,6 +34,49 @@ Public Class UserInterface
     Public Shared Function AskBeforeCashPayment(ByVal IDUzivatel As Integer) As Boolean
         Return Hodnota(SET_AskBeforeCashPayment, IDUzivatel)
     End Function
+
+    Friend Const ID_FavoritesPanel As Integer = 30000040
+    Friend Const ID_TerminalModeON As Integer = 30000041
+    Friend Const ID_DotazPredUkoncenim As Integer = 30000042
+
+    ''' <summary>Zapise osobni nastaveni uzivatele (1 = ano, 0 = ne).</summary>
+    Friend Shared Sub Zapsat(ByVal SetID As Integer, ByVal IDUzivatel As Integer, ByVal Value As Boolean)
+        Core.[Shared].Service.VerifySetID(SetID, IDUzivatel, "0")
+        Dim cm As New SqlCommand("UPDATE GLOBAL_Setting_User SET SET_VALUE=@Value WHERE SET_ID=@ID AND SET_IDUser=@User", NETCore.Database.Connection)
+        cm.Parameters.AddWithValue("@Value", If(Value, "1", "0"))
+        cm.Parameters.AddWithValue("@ID", SetID)
+        cm.Parameters.AddWithValue("@User", IDUzivatel)
+        Try
+            cm.ExecuteNonQuery()
+        Finally
+            NETCore.Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>Hlavni okno (020 MainForm) ukazuje panel oblibenych polozek.</summary>
+    Public Shared Property FavoritesPanel(ByVal IDUzivatel As Integer) As Boolean
+        Get
+            Return Hodnota(ID_FavoritesPanel, IDUzivatel)
+        End Get
+        Set(value As Boolean)
+            Zapsat(ID_FavoritesPanel, IDUzivatel, value)
+        End Set
+    End Property
+
+    ''' <summary>Hlavni okno (020 MainForm) bezi v rezimu terminalu (zapnuto nastrojem TerminalOn).</summary>
+    Public Shared Property TerminalModeON(ByVal IDUzivatel As Integer) As Boolean
+        Get
+            Return Hodnota(ID_TerminalModeON, IDUzivatel)
+        End Get
+        Set(value As Boolean)
+            Zapsat(ID_TerminalModeON, IDUzivatel, value)
+        End Set
+    End Property
+
+    ''' <summary>Pred ukoncenim programu se zeptat (020 MainForm).</summary>
+    Public Shared Function DotazPredUkoncenim(ByVal IDUzivatel As Integer) As Boolean
+        Return Hodnota(ID_DotazPredUkoncenim, IDUzivatel)
+    End Function
 End Class
 
 ''' <summary>Osobni nastaveni kontaktniho centra (GLOBAL_Setting_User): s fakturou tisknout i dodaci listy.</summary>
