@@ -104,5 +104,12 @@ Public Class ConatactCenter
     Public Shared Function VymazatAktivnihoPartnera(ByVal IDUzivatel As Integer) As Boolean
         Return UserInterface.Hodnota(SET_VymazatAktivnihoPartnera, IDUzivatel)
     End Function
+
+    Friend Const ID_CallCenterModeActive As Integer = 30000047
+
+    ''' <summary>Uzivatel pracuje v rezimu kontaktniho centra (hlavni okno 020 ukaze "(CC)").</summary>
+    Public Shared Function CallCenterModeActive(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(ID_CallCenterModeActive, IDUzivatel)
+    End Function
 End Class
 End Namespace

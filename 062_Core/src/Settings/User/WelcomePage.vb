@@ -18,5 +18,30 @@ Public Class WelcomePage
             NETCore.Database.Close(cm)
         End Try
     End Function
+
+    Friend Const ID_Zobrazit_PotrebaObjednani As Integer = 30000043
+    Friend Const ID_PotrebaObjednani_AutoRefresh As Integer = 30000044
+    Friend Const ID_Zobrazit_Vyroci As Integer = 30000045
+    Friend Const ID_Zobrazit_Akce As Integer = 30000046
+
+    ''' <summary>Uvodni stranka (020 frmWelcome) ukazuje potrebu objednani.</summary>
+    Public Shared Function Zobrazit_PotrebaObjednani(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(ID_Zobrazit_PotrebaObjednani, IDUzivatel)
+    End Function
+
+    ''' <summary>Seznam potreby objednani na uvodni strance se obnovuje sam.</summary>
+    Public Shared Function PotrebaObjednani_AutoRefresh(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(ID_PotrebaObjednani_AutoRefresh, IDUzivatel)
+    End Function
+
+    ''' <summary>Uvodni stranka ukazuje svatky a vyroci.</summary>
+    Public Shared Function Zobrazit_Vyroci(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(ID_Zobrazit_Vyroci, IDUzivatel)
+    End Function
+
+    ''' <summary>Uvodni stranka ukazuje cenove akce.</summary>
+    Public Shared Function Zobrazit_Akce(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(ID_Zobrazit_Akce, IDUzivatel)
+    End Function
 End Class
 End Namespace
