@@ -228,6 +228,16 @@ Public Class IForm
         _exclusivewithinform
         ''' <summary>Toolbar and all tabs within current "main tab" are | allowed.</summary>
         _exclusivewithinformNoSwitch = 9
+        ' Jmena z 020 (prihlasovaci okno a jeho designer).
+        Level2 = _exclusivewithinform
+        Containment = _exclusivewithinformNoSwitch
+        ' Urovne hlavniho okna 020 (MainFormV9): bezne okno, okno jen v ramci sve zalozky, prihlaseni.
+        None = _base
+        MainNormalNoTools = _base
+        MainNormalWithTools = _base
+        AtThisForm = _exclusivewithinform
+        LogginFormExclusive = 40
+        MainLogginForm = 41
     End Enum
 
     Public Property Exclusive As ExclusivityLevel = ExclusivityLevel._base

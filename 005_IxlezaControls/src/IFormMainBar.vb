@@ -929,6 +929,8 @@ Public Class IFormMainBar
         StartCurrentMonth = CurrentMonth
         ' Novy vydany doklad (052 frmAddDoklad): posledni rok, jako Month a Week.
         Year = LastYear
+        ' Jmeno z uvodni stranky 020 (frmWelcome): rozsah zadany rucne.
+        ManualSet = 0
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

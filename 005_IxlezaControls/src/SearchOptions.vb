@@ -83,4 +83,6 @@ Public Enum SearchOptions
     Conatining = Contains
     ' 008's other warehouses' stock: search by parameters, as the bar's default.
     Parametry = StartWith
+    ' Uvodni stranka 020 (frmWelcome): hledani v popisu, kdekoli v textu.
+    Description = Contains
 End Enum

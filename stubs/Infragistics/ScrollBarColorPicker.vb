@@ -8,6 +8,7 @@ Imports System.Windows.Forms
 Namespace Infragistics.Win.UltraWinScrollBar
     Public Enum ScrollBarArrowStyle
         [Default] = 0 : None : BothAtLeftTop : BothAtRightBottom : SeparateAtEnds
+        NextButtonToEnd
     End Enum
 
     ''' <summary>The scroll bar's settings; they act on the Windows Forms scroll bar that holds them.</summary>
@@ -84,6 +85,8 @@ Namespace Infragistics.UltraChart.Shared.Events
         Public ReadOnly Property RowLabel As String
         Public ReadOnly Property ColumnLabel As String
         Public ReadOnly Property DataValue As Double
+        ''' <summary>The drawn item of the point.</summary>
+        Public Property Primitive As Global.Infragistics.UltraChart.Core.Primitives.Primitive
     End Class
     Public Delegate Sub ChartDataEventHandler(sender As Object, e As ChartDataEventArgs)
 End Namespace

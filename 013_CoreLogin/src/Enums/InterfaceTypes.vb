@@ -11,5 +11,9 @@ Public Enum InterfaceTypes
     GUI = Standard
     ''' <summary>Sluzba bez okna (EDI automat 023 pak nehlasi prubeh hlavnimu oknu).</summary>
     Service = 110
+    ''' <summary>Rozhrani ERP, ktere nastavuje prihlasovaci okno 020 (LoginFormV9).</summary>
+    EnterpriseResourcePlanning = 40
+    ''' <summary>Zabezpecene rozhrani (020 IxlezaAppFramework po spusteni).</summary>
+    INTERFACE_IXLEZA_SECURED = 41
 End Enum
 End Namespace

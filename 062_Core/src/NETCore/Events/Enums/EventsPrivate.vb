@@ -23,5 +23,39 @@ Public Enum EventsPrivate
     VyhlaseniAktualizace = 12
     ''' <summary>Uzivatel prepnul sklad sezeni (seznam skladovych karet 008 nacte seznam znovu).</summary>
     Sklad_NastavenNovySklad = 100
+    ''' <summary>Kosik vyprazdnen (020 oblibene nactou znovu).</summary>
+    Basket_Deleted_Empty = 40
+    ''' <summary>Zmena hlavni nabidky (020 MainFormMenu).</summary>
+    Menu = 41
+    ''' <summary>Pridana oblibena polozka (020 MainFormMenuV9).</summary>
+    FavoritesAdded = 42
+    ''' <summary>Zmena hlavni nabidky (020 ctlMenu).</summary>
+    MainMenuChange = 43
+    ''' <summary>Odhlaseni uzivatele (020 ctlFavoritesV9).</summary>
+    LOGIN_LogOut = 44
+    ''' <summary>Obnoveni modulu (020 dpFavorites).</summary>
+    MngMod_Refresh = 45
+    ''' <summary>Dialog zrusen (020 frmFavoritesManager).</summary>
+    DialogCancel = 46
+    ''' <summary>Zmena strediska, skladu nebo obou v hlavnim okne 020 (MainFormV9; MainForm je jmenuje changeStredisko, changeSklad).</summary>
+    StrediskaSkladyChanged = 47
+    StrediskaChanged = 48
+    SkladyChanged = 49
+    changeStredisko = StrediskaChanged
+    changeSklad = SkladyChanged
+    ''' <summary>Zmena oblibenych polozek uzivatele (MainFormV9; MainForm: ReloadOblibeneNabidky).</summary>
+    UserFavoritesChanged = 140
+    ReloadOblibeneNabidky = UserFavoritesChanged
+    ''' <summary>Zmena opravneni (MainFormV9; MainForm: povoleni zmeny strediska).</summary>
+    PermissionChanged = 141
+    Users_PovolitZmenuStrediska_Changed = PermissionChanged
+    ''' <summary>Rezim kontaktniho centra strediska zapnut, resp. zrusen (MainForm).</summary>
+    Stredisko_SetCCMode = 142
+    Stredisko_ResetCCMode = 143
+    ''' <summary>Prislo potvrzeni povelu SMS (MainForm).</summary>
+    Global_PrisloPotvrzeniPovelSmsouboru = 144
+    ''' <summary>Prepnout komunikator na verejny chat, resp. na zpravy (MainForm).</summary>
+    SwitchToPublicChat = 145
+    SwitchToMessages = 146
 End Enum
 End Namespace
