@@ -197,7 +197,7 @@ Public Class ctlObjednavky
                 "                   isnull(OBJEDNAVKY_Polozky.Mnozstvi_Expedovat,0) as Mnozstvi_Expedovat ," & _
                 "                   isnull(OBJEDNAVKY_Polozky.Mnozstvi,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Zruseno,0)     as Mnozstvi_Zbyva, " & _
                 "                   ''  as MJ ," & _
-                "					" & Translator.TSQLOrderMode("ID_OdeslaniZpusob", "DruhObjednavky") & " ,  " & _
+                "					" & Core.Translator.TSQLOrderMode("ID_OdeslaniZpusob", "DruhObjednavky") & " ,  " & _
                 "                   OBJEDNAVKY_Polozky.Cena_Celkem_PoSleve as Castka ," & _
                 "					Meny.Val_2 as Mena ," & _
                 "                   OBJEDNAVKY_Polozky.Cena_Celkem_PoSleve_Cizi as CastkaCizi ," & _
@@ -205,19 +205,19 @@ Public Class ctlObjednavky
                 "                   CASE WHEN OBJEDNAVKY.ID_Kontakt<>OBJEDNAVKY.ID_Prijemce AND OBJEDNAVKY.ID_Prijemce>0 THEN Prijemci.Objednavky_Skupina ELSE Odberatele.Objednavky_Skupina END as Objednavky_Skupina, " & vbNewLine & _
                 "                   OBJEDNAVKY_Polozky.Poznamka, " & vbNewLine & _
                 "                   OBJEDNAVKY.Poznamka as Poznamka_Objednavka, " & vbNewLine & _
-                "                   " & Translator.TSQLOrderState("CASE WHEN isnull(OBJEDNAVKY_Polozky.Mnozstvi,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Zruseno,0)=0 THEN " & DocItemState.Complete & " WHEN isnull(OBJEDNAVKY_Polozky.Mnozstvi,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Zruseno,0) > 0 AND isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano,0)>0 THEN " & DocItemState.PartlyReleased & " ELSE " & DocItemState.Waiting & " END ", "Stav") & " , " & vbNewLine & _
-                "					" & Translator.TSQLYesNo("CASE WHEN isnull(ObjDod.cid,0)=0 THEN 0 ELSE 1 END", "ObjDodavText") & " ,  " & vbNewLine & _
-                "                   " & Translator.TSQLOrderExpType("CASE WHEN isnull(OBJEDNAVKY_Polozky.Mnozstvi_Expedovat,0)>0 THEN  " & DocItemExpType.Expedice & " WHEN isnull(OBJEDNAVKY_Polozky.Mnozstvi,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Zruseno,0)>0 AND isnull(OBJEDNAVKY_Polozky.Mnozstvi_Expedovat,0)=0 THEN " & DocItemExpType.Ceka & " ELSE " & DocItemExpType.BezZbozi & " END ", "Expedice") & " , " & vbNewLine & _
+                "                   " & Core.Translator.TSQLOrderState("CASE WHEN isnull(OBJEDNAVKY_Polozky.Mnozstvi,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Zruseno,0)=0 THEN " & DocItemState.Complete & " WHEN isnull(OBJEDNAVKY_Polozky.Mnozstvi,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Zruseno,0) > 0 AND isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano,0)>0 THEN " & DocItemState.PartlyReleased & " ELSE " & DocItemState.Waiting & " END ", "Stav") & " , " & vbNewLine & _
+                "					" & Core.Translator.TSQLYesNo("CASE WHEN isnull(ObjDod.cid,0)=0 THEN 0 ELSE 1 END", "ObjDodavText") & " ,  " & vbNewLine & _
+                "                   " & Core.Translator.TSQLOrderExpType("CASE WHEN isnull(OBJEDNAVKY_Polozky.Mnozstvi_Expedovat,0)>0 THEN  " & DocItemExpType.Expedice & " WHEN isnull(OBJEDNAVKY_Polozky.Mnozstvi,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano,0)-isnull(OBJEDNAVKY_Polozky.Mnozstvi_Zruseno,0)>0 AND isnull(OBJEDNAVKY_Polozky.Mnozstvi_Expedovat,0)=0 THEN " & DocItemExpType.Ceka & " ELSE " & DocItemExpType.BezZbozi & " END ", "Expedice") & " , " & vbNewLine & _
                 "                   v_UZIVATELE_Jmeno.Uzivatel, " & vbNewLine & _
-                "					" & Translator.TSQLYesNo("OBJEDNAVKY.Printed", "Tisknuto") & " ,  " & vbNewLine & _
+                "					" & Core.Translator.TSQLYesNo("OBJEDNAVKY.Printed", "Tisknuto") & " ,  " & vbNewLine & _
                 "                   SkladKarty.MinMJ , " & vbNewLine & _
                 "                   SkladKarty.MaxMJ, " & vbNewLine & _
                 "                   SkladKarty.DispMJ , " & vbNewLine & _
                 "                   ISNULL(DodavateleStavSkladu.MJ_Skladem, 0) + SkladKarty.DispMJ AS SklademPlusDodavatel, " & vbNewLine & _
                 "					PROVOZOVNY_CIS_Strediska.Nazev AS Stredisko,  " & vbNewLine & _
                 "                   OBJEDNAVKY.DistributedPartnerInfo,  " & vbNewLine & _
-                "                   " & Translator.TSQLYesNo("OBJEDNAVKY.WaitForNextOrder", "WaitForNextOrder") & " ,  " & vbNewLine & _
-                "                   " & Translator.TSQLYesNo("OBJEDNAVKY.LockRelease", "PozastavitExpedici") & " ,  " & vbNewLine & _
+                "                   " & Core.Translator.TSQLYesNo("OBJEDNAVKY.WaitForNextOrder", "WaitForNextOrder") & " ,  " & vbNewLine & _
+                "                   " & Core.Translator.TSQLYesNo("OBJEDNAVKY.LockRelease", "PozastavitExpedici") & " ,  " & vbNewLine & _
                 "					 SHOP_EnhancedInfo_SPZ.SPZ as SPZ, " & vbNewLine & _
                 "					 ISNULL(Prepared.Mnozstvi, 0.0) as ReleasePreparedAmount, " & vbNewLine & _
                 "					 ISNULL(Uvolnovani.Mnozstvi, 0.0) as ReleaseAmount, " & vbNewLine & _
@@ -800,9 +800,10 @@ Public Class ctlObjednavky
                 Case "Realizace"
                     ' Right 391 is checked before the release form opens.
                     If AccessRightManager.OveritOpravneni(391) = False Then Exit Sub
-                    Dim frm As New FrmVydejObjednavek
-                    frm.Nacist()
-                    NETCore.UserInterface.MainForm.GetNew.AddForm(frm)
+                    ' FrmVydejObjednavek (OBJEDNAVKY_REALIZACE) is out of the build (see IxleZaObjednavky.vbproj):
+                    'Dim frm As New FrmVydejObjednavek
+                    'frm.Nacist()
+                    'NETCore.UserInterface.MainForm.GetNew.AddForm(frm)
                 Case "mn_Refresh"
                     Nacist()
                 Case "PrintList"

@@ -122,4 +122,27 @@ Public Class Translator
         Return "isnull(" & Vyraz & ",0) AS [" & [Alias] & "]"
     End Function
 
+    ''' <summary>SQL vyraz: nazev druhu objednavky (InterfaceDefinition.Enums.DruhObjednavky) hodnoty Vyraz, pojmenovany Alias.</summary>
+    Public Shared Function TSQLOrderMode(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return TSQLCase("isnull(" & Vyraz & ",0)", [Alias], {0, "Běžná", 1, "Skladová", 2, "Intradenní", 3, "Předzásilková", 4, "Příslib", 5, "Osobní", 6, "Skladová výrobce", 7, "Intradenní podřízená", 8, "Rezervace", 500, "Výroba"})
+    End Function
+
+    ''' <summary>SQL vyraz: stav polozky objednavky (Objednavky.Odberatele.DocItemState) hodnoty Vyraz, pojmenovany Alias.</summary>
+    Public Shared Function TSQLOrderState(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return TSQLCase(Vyraz, [Alias], {0, "Čeká", 1, "Částečně vydáno", 2, "Vyřízeno"})
+    End Function
+
+    ''' <summary>SQL vyraz: expedice polozky objednavky (Objednavky.Odberatele.DocItemExpType) hodnoty Vyraz, pojmenovany Alias.</summary>
+    Public Shared Function TSQLOrderExpType(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return TSQLCase(Vyraz, [Alias], {0, "Bez zboží", 1, "Čeká na zboží", 2, "K expedici"})
+    End Function
+
+    Private Shared Function TSQLCase(ByVal Vyraz As String, ByVal [Alias] As String, ByVal CisloNazev() As Object) As String
+        Dim q As String = "CASE " & Vyraz
+        For i As Integer = 0 To CisloNazev.Length - 1 Step 2
+            q &= " WHEN " & CisloNazev(i) & " THEN N'" & Ixleza.Controls.TSaver.TranslateObject(CisloNazev(i + 1)) & "'"
+        Next
+        Return q & " ELSE N'' END AS [" & [Alias] & "]"
+    End Function
+
 End Class

@@ -17,5 +17,7 @@ Public Enum EventsPrivate
     DeliveryNote_Changed = 9
     ''' <summary>Zmena databaze (052 ctlDoklady nacte seznam znovu).</summary>
     DatabaseChanged = 10
+    ''' <summary>Zmena dat (053 ctlObjednavky nacte seznam znovu).</summary>
+    RefreshData = 11
 End Enum
 End Namespace
