@@ -921,6 +921,9 @@ Public Class IFormMainBar
         C_SelectedMonth = LastMonth
         ' Vsechny doklady od pocatku (editor faktury 052): editory data se nenastavuji.
         Historical = 0
+        ' 008's import designers: no preset range.
+        Normal = 0
+        StartCurrentMonth = CurrentMonth
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -73,4 +73,12 @@ Public Enum SearchOptions
     OnlyThisStatement = StartWith
     BeginsWith = StartWith
     AnyWord = Contains
+    ' 008's import designers: search by name, as the bar's default.
+    Name = StartWith
+    ' Hledani v celem textu (cast Ceny, 043).
+    Everywhere = Contains
+    ' 022's import of groups: the stored value contains the entered value anywhere.
+    Anywhere = Contains
+    ' Rucni fakturace vydejek (052): hledani v celem textu.
+    Conatining = Contains
 End Enum

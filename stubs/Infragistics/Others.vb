@@ -155,6 +155,7 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property ShowExpansionIndicator As Integer
         Public Property ItemHeight As Integer
         Public Property Sort As Integer
+        Public Property ColumnSet As UltraTreeColumnSet
     End Class
 
     ''' <summary>A node: a TreeNode whose Name is its key.</summary>
@@ -204,8 +205,9 @@ Namespace Infragistics.Win.UltraWinTree
         Public Function GetCellValue(column As UltraTreeNodeColumn) As Object
             Return Cells(column).Value
         End Function
-        ''' <summary>Repaints the tree that shows the node.</summary>
+        ''' <summary>Commits the cell values being edited and repaints the tree that shows the node.</summary>
         Public Sub Update()
+            Cells.CommitPending()
             If TreeView IsNot Nothing Then TreeView.Invalidate()
         End Sub
         Public Property DataKey As Object
@@ -304,6 +306,8 @@ Namespace Infragistics.Win.UltraWinTree
         Friend Sub New(b As TreeNodeCollection)
             _base = b
         End Sub
+        ' The look of the nodes in this collection (052 FrmFakturace sets their column set).
+        Public ReadOnly Property Override As New NodeOverride
         Default Public ReadOnly Property Item(indexOrKey As Object) As UltraTreeNode
             Get
                 If TypeOf indexOrKey Is String Then Return CType(_base(CStr(indexOrKey)), UltraTreeNode)

@@ -26,5 +26,6 @@ Public Class NakladovyList
             End Try
         End Set
     End Property
+
 End Class
 End Namespace

@@ -1,7 +1,10 @@
 Namespace NETCore.Ceny
-''' <summary>Okna spravy cen, ktera implementuje cast Ceny (043, PCL) a ktera UI.SetNew pri startu prevezme.</summary>
+''' <summary>
+''' Okna spravy cen, ktera drzi 043 (jeho PCL); MapClasses je preda do <see cref="UI.SetNew"/>.
+''' </summary>
 Public Interface IxlezaInterface_SpravaCen
-    ''' <summary>Okno pravidel referencnich cen.</summary>
     Sub ShowUI_RCPravidla()
+    Sub ShowUI_ImportMOCGroups()
+    Sub ShowUI_ImportPCGroups()
 End Interface
 End Namespace

@@ -77,5 +77,22 @@ Public Class Doprava
             Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>
+    ''' Dopravce (DOPRAVA_CIS_SeznamDoprav) dopravni sluzby IDSkupina pro formu uhrady IDFormaUhrady: doprava
+    ''' te formy uhrady, jinak doprava sluzby bez formy uhrady; -1 zadna.
+    ''' </summary>
+    Public Shared Function DopravakDopravniSluzbe(ByVal IDSkupina As Integer, ByVal IDFormaUhrady As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM DOPRAVA_CIS_SeznamDoprav WHERE SkupinaID=@S AND (ID_FormaUhrady=@F OR ID_FormaUhrady IS NULL) ORDER BY CASE WHEN ID_FormaUhrady=@F THEN 0 ELSE 1 END, ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@S", IDSkupina)
+            cm.Parameters.AddWithValue("@F", IDFormaUhrady)
+            Dim v As Object = cm.ExecuteScalar
+            Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
 End Class
 End Namespace

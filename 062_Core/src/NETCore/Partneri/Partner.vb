@@ -738,6 +738,8 @@ Public Class Partner
         ' Jmena skupin, jak je uvadi tisk faktury (052); sloupec je podle prvniho jmena hodnoty.
         Invoices = Faktury
         DeliveryNotes = Vydejky
+        ''' <summary>Dodaci listy - vydejky, jak je tiskne 052 (Tisk_Vydejka).</summary>
+        DodacíListyVýdejky = 7
     End Enum
 
     Public Shared Property DefaultPrintReportForGroup(ByVal ID As Integer, ByVal Group As DefaultReportGroup) As Integer
@@ -825,10 +827,10 @@ Public Class Partner
         End Get
     End Property
 
-    ''' <summary>Prijemce zbozi partnera (ID_Prijemce); -1, kdyz neni nastaven.</summary>
+    ''' <summary>Prijemce zbozi partnera (ID_PrijemceZbozi); -1, kdyz neni nastaven.</summary>
     Public Shared ReadOnly Property IDPrijemce(ByVal ID As Integer, ByVal ForDate As Date) As Integer
         Get
-            Dim v As Integer = CInt(Val(Hodnota(ID, "ID_Prijemce") & ""))
+            Dim v As Integer = CInt(Val(Hodnota(ID, "ID_PrijemceZbozi") & ""))
             Return If(v > 0, v, -1)
         End Get
     End Property
@@ -978,6 +980,16 @@ Public Class Partner
     ''' <summary>Jmeno skupiny ve sloupci DefaultReport_*: prvni jmeno jeji hodnoty v poradi deklarace.</summary>
     Private Shared Function SkupinaSloupec(ByVal Group As DefaultReportGroup) As String
         Return GetType(DefaultReportGroup).GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static).First(Function(f) CInt(f.GetValue(Nothing)) = CInt(Group)).Name
+    End Function
+    ''' <summary>Dodavateli se na skladovy stitek tiskne cizi kod polozky (SYSTEM_Kontakty.TisknoutCiziKodNaSkladovyStitek = 1).</summary>
+    Public Shared Function TisknoutCiziKodNaSkladovyStitek(ByVal ID As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT TisknoutCiziKodNaSkladovyStitek FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return Val(cm.ExecuteScalar & "") = 1
+        Finally
+            Database.Close(cm)
+        End Try
     End Function
 End Class
 End Namespace

@@ -66,5 +66,15 @@ Public MustInherit Class PokladniDoklad
             End Try
         End Set
     End Property
+
+    ''' <summary>Prijmovy pokladni doklad na zbyvajici castku dokladu IDDoklad; vraci jeho ID (-1 zadny).</summary>
+    Public Shared Function CreateIncome(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Podepsat As Boolean) As Integer
+        Return Create(Session, IDDoklad, TypRadyPD.Standardni, True, Math.Abs(Doklady.UniversalController.Castka(IDDoklad).Castka_ZbyvaUhradit), -1)
+    End Function
+
+    ''' <summary>Vydajovy pokladni doklad na zbyvajici castku dokladu IDDoklad; vraci jeho ID (-1 zadny).</summary>
+    Public Shared Function CreateOutcome(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Podepsat As Boolean) As Integer
+        Return Create(Session, IDDoklad, TypRadyPD.Standardni, True, -Math.Abs(Doklady.UniversalController.Castka(IDDoklad).Castka_ZbyvaUhradit), -1)
+    End Function
 End Class
 End Namespace

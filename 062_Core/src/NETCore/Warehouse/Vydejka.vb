@@ -25,7 +25,10 @@ Public Class Vydejka
     ''' </summary>
     Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDOdberatel As Integer, ByVal IDPrijemce As Integer, ByVal Druh As Enums.DruhVydeje,
                                   ByVal IDSklad As Integer, ByVal Prevod As Boolean, ByVal IDObjednavka As Integer, Optional ByVal Options As CreateOptions = Nothing) As Integer
-        Return Prijemka.Zalozit(If(Prevod, Enums.DruhPohybu.PrevodZeSkladu, Enums.DruhPohybu.Vydej), Session, IDOdberatel, IDPrijemce, -1, Druh, IDSklad, IDObjednavka, Now)
+        Dim ID As Integer = Prijemka.Zalozit(If(Prevod, Enums.DruhPohybu.PrevodZeSkladu, Enums.DruhPohybu.Vydej), Session, IDOdberatel, IDPrijemce, -1, Druh, IDSklad, IDObjednavka, Now)
+        ' Vydejka, ktera jeste neni na zadnem dokladu, ma ID_Doklad -1 (jak ji hleda rucni fakturace vydejek).
+        If ID > 0 Then IDDoklad(ID) = -1
+        Return ID
     End Function
 
     ''' <summary>
@@ -37,7 +40,10 @@ Public Class Vydejka
                                       ByVal SlevaProcenta As Double, ByVal BezDPH As Boolean, ByVal IDVyrobek As Integer, ByVal Zpracovat As Boolean, Optional ByVal IDObjednavka As Integer = -1,
                                       Optional ByVal IDPripad As Integer = -1, Optional ByVal IDObjednavkaPolozka As Integer = -1, Optional ByVal IDProdejce As Integer = -1, Optional ByVal IDParentItem As Integer = -1, Optional ByVal Negate As Boolean = False,
                                       Optional ByVal IDReklamace As Integer = -1, Optional ByVal IDOriginItem As Integer = -1, Optional ByVal IDVratka As Integer = -1, Optional ByVal IDVratkaPolozka As Integer = -1, Optional ByVal IDSklad As Integer = -1, Optional ByVal IDPozice As Integer = -1) As Integer
-        Return Prijemka.ZapsatPolozku(IDVydejka, IDProdukt, IDSkladKarta, IDMJ, 0, Mnozstvi, Poznamka, CenaVydejni, Zpracovat)
+        Dim ID As Integer = Prijemka.ZapsatPolozku(IDVydejka, IDProdukt, IDSkladKarta, IDMJ, 0, Mnozstvi, Poznamka, CenaVydejni, Zpracovat)
+        ' Polozka vydejky, ktera jeste neni na zadnem dokladu, ma ID_Doklad -1 (jak ji hleda fakturace vydejek).
+        If ID > 0 Then PolozkaDoDokladu(-1, ID)
+        Return ID
     End Function
 
     ''' <summary>Interni vydejka (DOKLADY_Prijemky.Je_Interni = 1).</summary>
@@ -210,6 +216,83 @@ Public Class Vydejka
         Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET " & Nazev & "=@H WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@H", Hodnota)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Stornuje vydejku ID: zapise storno (Je_Storno, datum, uzivatel, duvod) a s VratitNaSklad vrati
+    ''' vydane mnozstvi jejich polozek na skladove karty. Stornovanou vydejku znovu nestornuje; vraci True,
+    ''' kdyz storno zapsal.
+    ''' </summary>
+    Public Shared Function Storno(ByVal ID As Integer, ByVal Duvod As String, ByVal VratitNaSklad As Boolean) As Boolean
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET Je_Storno=1, Je_Storno_Datum=getdate(), Je_Storno_Uzivatel=@U, Je_Storno_Duvod=@Duvod WHERE ID=@ID AND isnull(Je_Storno,0)=0", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@U", CurrentConnection.mdCurrent.User.ID)
+            cm.Parameters.AddWithValue("@Duvod", Duvod & "")
+            cm.Parameters.AddWithValue("@ID", ID)
+            If cm.ExecuteNonQuery() < 1 Then Return False
+        Finally
+            Database.Close(cm)
+        End Try
+        If VratitNaSklad Then
+            Dim cv As New SqlCommand("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@ID AND P.ID_SkladKarta=SKLAD_Karty.ID),0) " &
+                                     "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID)", Database.Connection)
+            Try
+                cv.Parameters.AddWithValue("@ID", ID)
+                cv.ExecuteNonQuery()
+            Finally
+                Database.Close(cv)
+            End Try
+        End If
+        Return True
+    End Function
+
+    ''' <summary>Forma uhrady vydejky (DOKLADY_Prijemky.ID_FormaUhrady); bez ni -1.</summary>
+    Public Shared Function IDFormaUhrady(ByVal ID As Integer) As Integer
+        Return CInt(Val(Sloupec(ID, "ID_FormaUhrady", -1)))
+    End Function
+
+    ''' <summary>Castka vydejky v jeji mene: soucet polozek po sleve (DOKLADY_Polozky.Cena_Celkem_PoSleve).</summary>
+    Public Shared Function CastkaCizi(ByVal ID As Integer) As Double
+        Dim cm As New SqlCommand("SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return Database.cSysnum(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Vydejka je v cizi mene (ID_Mena_Cizi jina nez hlavni obchodni mena).</summary>
+    Public Shared Function JeZahranicni(ByVal ID As Integer) As Boolean
+        Dim m As Integer = IDMenaCizi(ID)
+        Return m > 0 AndAlso m <> Setting.SettingForMenaKurz.HlavniObchodniMena
+    End Function
+
+    ''' <summary>Posledni tiskopis, kterym byla vydejka vytistena nebo odeslana (DOKLADY_Prijemky.ID_LastReport); -1 zadny.</summary>
+    Public Shared Property IDLastReport(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Sloupec(ID, "ID_LastReport", -1)))
+        End Get
+        Set(ByVal value As Integer)
+            ZapsatSloupec(ID, "ID_LastReport", value)
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Ulozi do vydejky stav odberatele v dobe tisku: jeho neuhrazene pohledavky (vydane doklady bez uhrady)
+    ''' a soucet jeho bonusovych bodu (SYSTEM_Kontakty_BonusPoints).
+    ''' </summary>
+    Public Shared Sub UlozitDoVydejkyAktualniStavPohledavekaBonusovychBodu(ByVal ID As Integer)
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET " &
+                                 "StavPohledavek=(SELECT isnull(sum(isnull(D.Castka,0) - isnull((SELECT sum(U.Castka) FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=D.ID),0)),0) FROM DOKLADY D WHERE D.ID_Kontakt=DOKLADY_Prijemky.ID_Dodavatel AND D.ID_TypDokladu=@Typ AND isnull(D.Je_Storno,0)=0), " &
+                                 "StavBonusovychBodu=(SELECT isnull(sum(B.Points),0) FROM SYSTEM_Kontakty_BonusPoints B WHERE B.ID_Partner=DOKLADY_Prijemky.ID_Dodavatel) WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Typ", CInt(Doklady.Vydane.Enums.Typy.Vydane))
             cm.Parameters.AddWithValue("@ID", ID)
             cm.ExecuteNonQuery()
         Finally

@@ -8,6 +8,8 @@ Namespace NETCore.Doklady.Prijate.Enums
         Dobropis_fa_prijata = 8
         OpravnyDanovyDoklad = 8
         Prijata_faktura = 1
+            ''' <summary>Vydejka (DOKLADY_Prijemky.ID_Typ, Warehouse.Enums.DruhPohybu.Vydejka).</summary>
+        Vydejka = 2
     End Enum
 
     ''' <summary>Jak seznam prijatych dokladu ukazuje polozky (027 Add_Polozka).</summary>
@@ -25,6 +27,17 @@ Namespace NETCore.Doklady.Prijate.Enums
         MnozstvoveZmeny_CenaPoJednotkach = Zbozi
         Skupiny = Zbozi
         NotDefined = Vse
+    End Enum
+
+    ''' <summary>Jak se prijaty doklad otevre (PCLDoklady.Open): normalne, nebo se v okne dodaciho
+    ''' listu hned spusti import polozek z objednavek, ze souboru nebo carovych kodu.</summary>
+    Public Enum OpenType
+        Nedefinovano = -1
+        Normal = 0
+        FormDefault = 0
+        BeginImport_Objednavky = 1
+        BeginImport_XML = 2
+        BeginImport_CarKod = 3
     End Enum
 
 End Namespace

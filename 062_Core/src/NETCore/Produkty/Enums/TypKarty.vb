@@ -9,5 +9,7 @@ Public Enum TypKarty
     Vyrobci_skupiny = 7
     ''' <summary>Karta zbozi (produkt).</summary>
     Zbozi = Produkt
+    ''' <summary>Ostatni (nezbozove) karty ve strukture skladu.</summary>
+    OstatniKarty = 2
 End Enum
 End Namespace
