@@ -38,7 +38,7 @@ Partial Public Class FrmVydejObjednavek
       cmd2.ExecuteNonQuery() : Database.Close(cmd2)
 
     Catch ex As Exception
-      UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+      Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
     End Try
   End Sub
 
@@ -87,7 +87,7 @@ Partial Public Class FrmVydejObjednavek
         Next
         ' Delivered quantities are added only when the move-out succeeds. The branch message and
         ' the opening of the transfer below happen either way.
-        If Warehouse.Transfer.OnePhaseMoveOut(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, newTR, Ixleza.Enums.MoveType.PovodneZbozi, Warehouse.Prevod.MultiKoneckDokladu.PovodneZbozi, spolecnosVe, spolecnosVe) Then
+        If Warehouse.Transfer.OnePhaseMoveOut(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, newTR, Core.NETCore.Enums.MoveType.PovodneZbozi, Warehouse.Prevod.MultiKoneckDokladu.PovodneZbozi, spolecnosVe, spolecnosVe) Then
           'Už při finalizaci převodu se aktualizuje u objednávky množství dodáno
           For Each IDPolozka As Integer In objZprac.Keys
             Odberatele.Polozka.AddMJDodano(IDPolozka, objZprac(IDPolozka))
@@ -109,7 +109,7 @@ Partial Public Class FrmVydejObjednavek
       End If
 
     Catch ex As Exception
-      UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+      Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
       Return False
     End Try
   End Function
@@ -190,7 +190,7 @@ Partial Public Class FrmVydejObjednavek
       rdrNcelkem.Close()
 
     Catch ex As Exception
-      UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+      Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
     Finally
       Database.Close(rdrNcelkem, sqlNcelkem)
     End Try

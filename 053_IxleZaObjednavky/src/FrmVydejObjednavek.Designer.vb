@@ -30,8 +30,8 @@ Partial Class FrmVydejObjednavek
         ' Nahrání tlačítek na panely
         SystemResources.ResourceManager.RegisterForm(Me)
 
-        DirectCast(UltraToolbarsManager1.Tools("GroupBy"), Infragistics.Win.UltraWinToolbars.StateButtonTool).Checked = Settings.User.Orders.Realizace_SeskupitPodleZakaznika(CurrentConnection.mdCurrent.User.ID)
-        DirectCast(UltraToolbarsManager1.Tools("ViewAll"), Infragistics.Win.UltraWinToolbars.StateButtonTool).Checked = Settings.User.Orders.Realizace_ZobrazovatNedostupne(CurrentConnection.mdCurrent.User.ID)
+        DirectCast(UltraToolbarsManager1.Tools("GroupBy"), Infragistics.Win.UltraWinToolbars.StateButtonTool).Checked = Core.Settings.User.Orders.Realizace_SeskupitPodleZakaznika(CurrentConnection.mdCurrent.User.ID)
+        DirectCast(UltraToolbarsManager1.Tools("ViewAll"), Infragistics.Win.UltraWinToolbars.StateButtonTool).Checked = Core.Settings.User.Orders.Realizace_ZobrazovatNedostupne(CurrentConnection.mdCurrent.User.ID)
 
 
         iLoaed = True
@@ -49,8 +49,8 @@ Partial Class FrmVydejObjednavek
         SystemResources.ResourceManager.RegisterForm(Me)
 
 
-        DirectCast(UltraToolbarsManager1.Tools("GroupBy"), Infragistics.Win.UltraWinToolbars.StateButtonTool).Checked = Settings.User.Orders.Realizace_SeskupitPodleZakaznika(CurrentConnection.mdCurrent.User.ID)
-        DirectCast(UltraToolbarsManager1.Tools("ViewAll"), Infragistics.Win.UltraWinToolbars.StateButtonTool).Checked = Settings.User.Orders.Realizace_ZobrazovatNedostupne(CurrentConnection.mdCurrent.User.ID)
+        DirectCast(UltraToolbarsManager1.Tools("GroupBy"), Infragistics.Win.UltraWinToolbars.StateButtonTool).Checked = Core.Settings.User.Orders.Realizace_SeskupitPodleZakaznika(CurrentConnection.mdCurrent.User.ID)
+        DirectCast(UltraToolbarsManager1.Tools("ViewAll"), Infragistics.Win.UltraWinToolbars.StateButtonTool).Checked = Core.Settings.User.Orders.Realizace_ZobrazovatNedostupne(CurrentConnection.mdCurrent.User.ID)
         iLoaed = True
 
     End Sub

@@ -800,10 +800,9 @@ Public Class ctlObjednavky
                 Case "Realizace"
                     ' Right 391 is checked before the release form opens.
                     If AccessRightManager.OveritOpravneni(391) = False Then Exit Sub
-                    ' FrmVydejObjednavek (OBJEDNAVKY_REALIZACE) is out of the build (see IxleZaObjednavky.vbproj):
-                    'Dim frm As New FrmVydejObjednavek
-                    'frm.Nacist()
-                    'NETCore.UserInterface.MainForm.GetNew.AddForm(frm)
+                    Dim frm As New FrmVydejObjednavek
+                    frm.Nacist()
+                    NETCore.UserInterface.MainForm.GetNew.AddForm(frm)
                 Case "mn_Refresh"
                     Nacist()
                 Case "PrintList"

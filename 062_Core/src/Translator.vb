@@ -145,4 +145,12 @@ Public Class Translator
         Return q & " ELSE N'' END AS [" & [Alias] & "]"
     End Function
 
+    ''' <summary>SQL vyraz: nazev typu konecneho dokladu objednavky (OBJEDNAVKY.FinalDocumentType) hodnoty Vyraz; s prazdnym Alias bez pojmenovani.</summary>
+    Public Shared Function TSQLOrderFinalDocumentType(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Dim q As String = TSQLCase(Vyraz, "", {0, "Dle nastavení", 1, "Dodací list", 2, "Faktura", 3, "Paragon"})
+        q = q.Substring(0, q.LastIndexOf(" AS ["))
+        If [Alias] = "" Then Return "(" & q & ")"
+        Return q & " AS [" & [Alias] & "]"
+    End Function
+
 End Class

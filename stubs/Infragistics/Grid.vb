@@ -783,6 +783,12 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Overrides Function ToString() As String
             Return Key
         End Function
+        ''' <summary>Whether the rows are grouped by this column; the stand-in does not group rows.</summary>
+        Public ReadOnly Property IsGroupByColumn As Boolean
+            Get
+                Return False
+            End Get
+        End Property
     End Class
 #End Region
 
@@ -1063,7 +1069,8 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Grid.ParentGrid.ChildOf
             End Get
         End Property
-        Public ReadOnly Property HasChild As Boolean
+        ''' <summary>Whether the row has child rows (hidden ones count only without excludeHidden).</summary>
+        Public ReadOnly Property HasChild(Optional excludeHidden As Boolean = False) As Boolean
             Get
                 Dim drv = TryCast(ListObject, DataRowView)
                 If drv Is Nothing OrElse Grid.ChildGrid Is Nothing Then Return False
@@ -1202,6 +1209,18 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Function GetCellValue(key As String) As Object
             Return Cells(key).Value
         End Function
+        ''' <summary>The column a group-by row groups by; the stand-in shows no group-by rows, so a row has none.</summary>
+        Public ReadOnly Property Column As UltraGridColumn
+            Get
+                Return Nothing
+            End Get
+        End Property
+        ''' <summary>The rows under a group-by row: here the row's child rows.</summary>
+        Public ReadOnly Property Rows As RowsCollection
+            Get
+                Return ChildBands(0).Rows
+            End Get
+        End Property
     End Class
 
     ''' <summary>The rows of the grid in list order.</summary>
@@ -1292,6 +1311,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
             Return GetEnumerator()
         End Function
+        ''' <summary>The summary values shown for these rows; the stand-in shows band totals only in the footer, so none.</summary>
+        Public ReadOnly Property SummaryValues As New List(Of SummaryValue)
     End Class
 
     Public Class SelectedRowsCollection

@@ -19,6 +19,18 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return If(_row.Grid.ChildGrid Is Nothing, 0, 1)
             End Get
         End Property
+        ''' <summary>The first child row of the row (Nothing when it has none).</summary>
+        Public ReadOnly Property FirstRow As UltraGridRow
+            Get
+                If Count = 0 Then Return Nothing
+                Return Item(0).Rows.Cast(Of UltraGridRow).FirstOrDefault
+            End Get
+        End Property
+        Public Function GetEnumerator() As IEnumerator(Of UltraGridChildBand)
+            Dim Bands As New List(Of UltraGridChildBand)
+            If Count > 0 Then Bands.Add(Item(0))
+            Return Bands.GetEnumerator
+        End Function
     End Class
 
     ''' <summary>A child band of one row: the band and the row's child rows.</summary>

@@ -956,4 +956,13 @@ Public Class IxleZaGrid
     Public Sub LoadData(ByVal SQL As String, ByVal SQLChild As String)
         LoadDataAsyncMultiBand(SQL, SQLChild, "ID", "ID_PolozkaZdroj")
     End Sub
+
+    ''' <summary>Prida soucet sloupce do zapati mrizky, psany barvou Barva.</summary>
+    Public Sub SummariesAdd(ByVal Type As SummaryType, ByVal ColumnKey As String, ByVal Format As SummaryField.SummaryFormat, ByVal Barva As System.Drawing.Color)
+        SummariesAdd(Type, ColumnKey, Format)
+        Try
+            Me.DisplayLayout.Bands(0).Summaries("SUM_" & ColumnKey & "_" & CInt(Type)).Appearance.ForeColor = Barva
+        Catch
+        End Try
+    End Sub
 End Class

@@ -148,5 +148,28 @@ Public Class Controller
         Next
     End Sub
 #End Region
+
+    ''' <summary>
+    ''' Posle zpravu aktivnim uzivatelum strediska IDStredisko (UZIVATELE.set_ID_Stredisko); odesilateli
+    ''' jen s VcetneOdesilatele.
+    ''' </summary>
+    Public Shared Sub SendMessageToBranch(ByVal Text As String, ByVal IDStredisko As Integer, ByVal Priorita As Enums.MessagePriority, ByVal Typ As Enums.MessageType, ByVal VcetneOdesilatele As Boolean)
+        Dim Users As New List(Of Integer)
+        Dim cm As New SqlCommand("SELECT ID FROM UZIVATELE WHERE isnull(Je_Uzivatel_Aktivni,0)=1 AND isnull(Archivace,0)=0 AND set_ID_Stredisko=@Stredisko AND (ID<>@User OR @Vcetne=1)", Database.Connection)
+        cm.Parameters.AddWithValue("@Stredisko", IDStredisko)
+        cm.Parameters.AddWithValue("@User", CurrentConnection.mdCurrent.User.ID)
+        cm.Parameters.AddWithValue("@Vcetne", If(VcetneOdesilatele, 1, 0))
+        Dim rd As SqlDataReader = Nothing
+        Try
+            rd = cm.ExecuteReader
+            While rd.Read
+                Users.Add(CInt(rd("ID")))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        InsertMessage(Text, Users, Priorita, Typ)
+        Events.UI.UIPublic.AddEvent(Events.Enums.Events.NewMessage, Users)
+    End Sub
 End Class
 End Namespace

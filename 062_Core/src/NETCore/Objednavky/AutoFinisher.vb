@@ -88,5 +88,48 @@ Public Class AutoFinisher
     End Function
     ''' <summary>Polozky objednavek (OrderData) jsou nactene.</summary>
     Public Event AfterOrderDataLoaded()
+
+    ''' <summary>
+    ''' Dopocita radkam seznamu realizace (sloupce ID_Polozka, IDTypPolozky, MnozstviZbyvaDodat,
+    ''' Mnozstvi_Skladem_Skupina, ID_IsWaiting) pripravene mnozstvi: AvailQty ihned (z OrderData,
+    ''' nactene znovu), AvailQtyTotal vcetne zbozi ostatnich karet skupiny, a stav AvailState s textem:
+    ''' 1 pripraveno, 2 castecne, 3 jen po zamene, 4 ceka na dalsi objednavku, 5 nedostupne.
+    ''' Nezbozove polozky jsou pripraveny cele.
+    ''' </summary>
+    Public Sub EvaluateItems(ByVal Polozky As DataTable)
+        iOrderData = LoadOrderData()
+        RaiseEvent AfterOrderDataLoaded()
+        Dim Pripraveno As New Dictionary(Of Integer, Double)
+        For Each rw As DataRow In iOrderData.Rows
+            If Not IsDBNull(rw("AvailQty")) Then Pripraveno(CInt(rw("ID_Polozka"))) = CDbl(rw("AvailQty"))
+        Next
+        Dim Texty() As String = {"", "Připraveno", "Částečně", "Po záměně", "Čeká", "Nedostupné"}
+        For Each rw As DataRow In Polozky.Rows
+            Dim Zbyva As Double = Val(rw("MnozstviZbyvaDodat") & "")
+            Dim Ihned As Double = 0
+            If Val(rw("IDTypPolozky") & "") <> Global.Core.Shared.Doklady.Enums.TypPolozky.Zbozi Then
+                Ihned = Zbyva
+            ElseIf Pripraveno.ContainsKey(CInt(rw("ID_Polozka"))) Then
+                Ihned = Math.Min(Pripraveno(CInt(rw("ID_Polozka"))), Zbyva)
+            End If
+            Dim Celkem As Double = Math.Min(Zbyva, Ihned + Math.Max(0, Val(rw("Mnozstvi_Skladem_Skupina") & "")))
+            rw("AvailQty") = If(Ihned > 0, CObj(Ihned), DBNull.Value)
+            rw("AvailQtyTotal") = Celkem
+            Dim Stav As Integer
+            If Val(rw("ID_IsWaiting") & "") = 1 Then
+                Stav = 4
+            ElseIf Ihned > 0 AndAlso Ihned >= Zbyva Then
+                Stav = 1
+            ElseIf Ihned > 0 Then
+                Stav = 2
+            ElseIf Celkem > 0 Then
+                Stav = 3
+            Else
+                Stav = 5
+            End If
+            rw("AvailState") = Stav
+            rw("AvailStateText") = Ixleza.Controls.TSaver.TranslateObject(Texty(Stav))
+        Next
+    End Sub
 End Class
 End Namespace

@@ -58,5 +58,17 @@ Public Class Polozka
             Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>Pricte Mnozstvi k dodanemu mnozstvi polozky (OBJEDNAVKY_Polozky.Mnozstvi_Dodano).</summary>
+    Public Shared Sub AddMJDodano(ByVal ID As Integer, ByVal Mnozstvi As Double)
+        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Dodano=isnull(Mnozstvi_Dodano,0)+@H WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@H", Mnozstvi)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
 End Class
 End Namespace

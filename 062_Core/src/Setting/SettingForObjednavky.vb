@@ -1,0 +1,41 @@
+Namespace Setting
+''' <summary>
+''' Nastaveni objednavek odberatelu (radky Z_SYSTEM_GLOBAL_SETTING 100053001-100053003): kolik dni
+''' zpet plati objednavka pro realizaci, zda realizace pocita se zamenitelnosti skupin jen u
+''' dodavatelu s globalnim cenotvorbou (GPC), zda realizace ukazuje skladove pozice.
+''' </summary>
+Public Class SettingForObjednavky
+
+    Private Shared Function Hodnota(ByVal ID As Integer) As String
+        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@ID", ID)
+            Return Cmd.ExecuteScalar & ""
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
+
+    ''' <summary>Pocet dni, po ktere je prijata objednavka platna pro realizaci.</summary>
+    Public Shared ReadOnly Property DobaPlatnostiObjednavky() As Integer
+        Get
+            Return CInt(Val(Hodnota(100053001)))
+        End Get
+    End Property
+
+    ''' <summary>Realizace bere zbozi skupiny jako zamenitelne jen u dodavatelu s Price_GlobalPricing.</summary>
+    Public Shared ReadOnly Property PriRealizaciZohlednovatZamenitelnostDleGPCDodavatelu() As Boolean
+        Get
+            Return Val(Hodnota(100053002)) = 1
+        End Get
+    End Property
+
+    ''' <summary>Seznam realizace ukazuje skladove pozice skupin.</summary>
+    Public Shared ReadOnly Property VRealizaciZobrazovatPozice() As Boolean
+        Get
+            Return Val(Hodnota(100053003)) = 1
+        End Get
+    End Property
+
+End Class
+End Namespace
