@@ -96,7 +96,7 @@ GO
 -- Amounts of order items prepared for transport.
 CREATE TABLE OBJEDNAVKY_Polozky_TransportPrepare (
     ID int IDENTITY(1,1) PRIMARY KEY,
-    IDPolozkyObjednavky int NULL,
+    IDPolozkaObjednavky int NULL,
     Mnozstvi float NULL
 )
 GO
@@ -107,4 +107,42 @@ CREATE TABLE DOPRAVA_CIS_Zasilkovna_Branches (
     Country nvarchar(10) NULL,
     Name nvarchar(255) NULL
 )
+GO
+
+-- The realisation (OBJEDNAVKY_REALIZACE) lists orders of the last 30 days (SettingForObjednavky.DobaPlatnostiObjednavky).
+INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (100053001, N'30')
+GO
+
+-- The partner's register entry, which 038's Partner.PartnerInfo reads when an order takes its customer's data (ImportInfoOdberatel).
+ALTER TABLE SYSTEM_Kontakty ADD
+    SpisovaZnacka nvarchar(100) NULL,
+    SpisovaZnacka_2 nvarchar(50) NULL,
+    SpisovaZnacka_3 nvarchar(50) NULL
+GO
+
+-- The realisation (FrmVydejObjednavek) lists the orders of the centres that a warehouse serves, and the
+-- originally released quantity of each release.
+CREATE TABLE PROVOZOVNY_CIS_Sklady_Strediska (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDSklad int NULL,
+    IDStredisko int NULL
+)
+GO
+
+ALTER TABLE OBJEDNAVKY_Polozky_Release ADD
+    ORIGQTY float NULL,
+    IDObjednavka int NULL
+GO
+
+-- What the realisation reads of an order (its own final document and its type) and of its items
+-- (pro-forma delivery note, sort order, forced release).
+ALTER TABLE OBJEDNAVKY ADD
+    FinalDocumentSeparate int NULL,
+    FinalDocumentType int NULL
+GO
+
+ALTER TABLE OBJEDNAVKY_Polozky ADD
+    ProformaDL int NULL,
+    SortOrder int NULL,
+    ForceRelease int NULL
 GO

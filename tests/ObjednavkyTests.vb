@@ -226,4 +226,86 @@ Public Class ObjednavkyTests
             Assert.Contains(Find(Of UltraGrid)(F, "GrdUpr").Rows.Cast(Of UltraGridRow), Function(r) CInt(r.Cells("ID").Value) = IDNavrh)
         End Using
     End Sub
+#Region "Customer orders (OBJED_ODBER, OBJEDNAVKY_REALIZACE)"
+    ''' <summary>A customer order of the test partner with one item of the test product per quantity, made by 038's order engine.</summary>
+    Private Function CustomerOrder(ParamArray MJ() As Double) As Integer
+        Dim S = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Dim ID = Core.[Shared].Objednavky.Odberatele.Objednavka.Create(IDDodavatel, IDDodavatel, -1, -1, "Test 053 odběratel", Core.[Shared].Objednavky.Enums.ExpedicniMoment.Ihned, S.IDSklad, S.IDStredisko, InterfaceDefinition.Enums.DruhObjednavky.Bezna)
+        For Each Q In MJ
+            Core.[Shared].Objednavky.Odberatele.Objednavka.CreateItem_NEW(ID, IDProdukt, -1, -1, "T053 položka", Q, 0, 0, 100, 121, 100, 121, 0, "", "", "", False, New InterfaceDefinition.RALMETEC.SearchHistoryItemDescriptor("", ""), False)
+        Next
+        Return ID
+    End Function
+
+    ''' <summary>The rows of Grid whose Column holds ID, once the grid's asynchronous load has brought them.</summary>
+    Private Shared Function RowsOf(Grid As UltraGrid, Column As String, ID As Integer, Count As Integer) As List(Of UltraGridRow)
+        Dim Till = Now.AddSeconds(15)
+        Dim Rows As New List(Of UltraGridRow)
+        Do
+            Application.DoEvents()
+            Rows = Grid.Rows.Cast(Of UltraGridRow).Where(Function(r) r.IsDataRow AndAlso Val(r.Cells(Column).Value & "") = ID).ToList
+            If Rows.Count >= Count OrElse Now > Till Then Return Rows
+            Threading.Thread.Sleep(50)
+        Loop
+    End Function
+
+    ''' <summary>Opens the customer orders as MainForm's RunModuleInternal does for OBJED_ODBER, and starts its Realizace tool.</summary>
+    Private Shared Function OpenRealisation() As FrmVydejObjednavek
+        Using L As New frmList_ObjednavkyPrijate
+            L.Show()
+            Application.DoEvents()
+            ClickTool(Toolbar(Find(Of ctlObjednavky)(L, "CtlObjednavkyOdberatele21"), "UltraToolbarsManager1"), "Realizace")
+        End Using
+        Return Application.OpenForms.OfType(Of FrmVydejObjednavek).Last
+    End Function
+
+    <Fact>
+    Public Sub OBJED_ODBER_ListShowsTheOrderWithItsTwoItems()
+        Dim ID = CustomerOrder(10, 5)
+        Using L As New frmList_ObjednavkyPrijate
+            L.Show()
+            Application.DoEvents()
+            Dim Rows = RowsOf(Find(Of UltraGrid)(Find(Of ctlObjednavky)(L, "CtlObjednavkyOdberatele21"), "IxleZaGrid1"), "ID_Objednavka", ID, 2)
+            Assert.Equal({10.0, 5.0}, Rows.Select(Function(r) CDbl(r.Cells("Mnozstvi").Value)).OrderByDescending(Function(x) x).ToArray)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OBJEDNAVKY_REALIZACE_ListsWhatRemainsToDeliver()
+        Dim ID = CustomerOrder(10, 5)
+        Value("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Dodano=4 WHERE ID_Objednavka=@ID AND Mnozstvi=10", ID)
+        Using F = OpenRealisation()
+            Dim Rows = RowsOf(Find(Of UltraGrid)(F, "Grd"), "ID", ID, 2)
+            Assert.Equal({6.0, 5.0}, Rows.Select(Function(r) CDbl(r.Cells("MnozstviZbyvaDodat").Value)).OrderByDescending(Function(x) x).ToArray)
+            Assert.All(Rows, Sub(r) Assert.StartsWith("Test 053 Dodavatel", CStr(r.Cells("Odberatel").Value)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OBJEDNAVKY_REALIZACE_StockGoesToTheOlderItemsFirst()
+        ' 12 in stock: the 10 of the first item are ready, the second item gets the 2 left, a later order nothing.
+        Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO) VALUES (" & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & ", @ID, 12)", IDProdukt)
+        Dim A = CustomerOrder(10), B = CustomerOrder(5), C = CustomerOrder(3)
+        Value("UPDATE OBJEDNAVKY SET Datum=dateadd(minute, -2, Datum) WHERE ID=@ID", A)
+        Value("UPDATE OBJEDNAVKY SET Datum=dateadd(minute, -1, Datum) WHERE ID=@ID", B)
+        Using F = OpenRealisation()
+            Dim Grid = Find(Of UltraGrid)(F, "Grd")
+            Dim Stav = Function(ID As Integer) RowsOf(Grid, "ID", ID, 1).Single
+            Assert.Equal({1.0, 10.0}, {CDbl(Stav(A).Cells("AvailState").Value), CDbl(Stav(A).Cells("AvailQty").Value)})
+            Assert.Equal({2.0, 2.0}, {CDbl(Stav(B).Cells("AvailState").Value), CDbl(Stav(B).Cells("AvailQty").Value)})
+            Assert.Equal(5, CInt(Stav(C).Cells("AvailState").Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OBJEDNAVKY_REALIZACE_LeavesOutOrdersPastTheirValidity()
+        Dim Stara = CustomerOrder(2), Nova = CustomerOrder(1)
+        Value("UPDATE OBJEDNAVKY SET Datum=dateadd(day, -(1 + " & Core.Setting.SettingForObjednavky.DobaPlatnostiObjednavky & "), getdate()) WHERE ID=@ID", Stara)
+        Using F = OpenRealisation()
+            Dim Grid = Find(Of UltraGrid)(F, "Grd")
+            Assert.Single(RowsOf(Grid, "ID", Nova, 1))
+            Assert.Empty(RowsOf(Grid, "ID", Stara, 0))
+        End Using
+    End Sub
+#End Region
 End Class
