@@ -110,7 +110,7 @@ CREATE TABLE DOPRAVA_CIS_Zasilkovna_Branches (
 GO
 
 -- The realisation (OBJEDNAVKY_REALIZACE) lists orders of the last 30 days (SettingForObjednavky.DobaPlatnostiObjednavky).
-INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (100053001, N'30')
+INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (100053070, N'30')
 GO
 
 -- The partner's register entry, which 038's Partner.PartnerInfo reads when an order takes its customer's data (ImportInfoOdberatel).

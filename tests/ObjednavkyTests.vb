@@ -271,6 +271,44 @@ Public Class ObjednavkyTests
     End Sub
 
     <Fact>
+    Public Sub OBJED_ODBER_SetCanceledCancelsWhatIsNotDeliveredYet()
+        Dim ID = CustomerOrder(10, 5)
+        Value("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Dodano=CASE WHEN Mnozstvi=10 THEN 4 ELSE 7 END WHERE ID_Objednavka=@ID", ID)
+        Using L As New frmList_ObjednavkyPrijate
+            L.Show()
+            Application.DoEvents()
+            Dim C = Find(Of ctlObjednavky)(L, "CtlObjednavkyOdberatele21")
+            For Each r In RowsOf(Find(Of UltraGrid)(C, "IxleZaGrid1"), "ID_Objednavka", ID, 2)
+                r.Selected = True
+            Next
+            ClickTool(Toolbar(C, "UltraToolbarsManager1"), "SetCanceled")
+        End Using
+        ' 10 ordered, 4 delivered: 6 cancelled; 5 ordered, 7 delivered: none.
+        Assert.Equal(6.0, CDbl(Value("SELECT Mnozstvi_Zruseno FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID AND Mnozstvi=10", ID)))
+        Assert.Equal(0.0, CDbl(Value("SELECT Mnozstvi_Zruseno FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID AND Mnozstvi=5", ID)))
+    End Sub
+
+    <Fact>
+    Public Sub OBJED_ODBER_DeleteKeepsItemsWithDeliveredGoods()
+        Dim ID = CustomerOrder(10, 5)
+        Value("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Dodano=1 WHERE ID_Objednavka=@ID AND Mnozstvi=5", ID)
+        Using L As New frmList_ObjednavkyPrijate
+            L.Show()
+            Application.DoEvents()
+            Dim C = Find(Of ctlObjednavky)(L, "CtlObjednavkyOdberatele21")
+            For Each r In RowsOf(Find(Of UltraGrid)(C, "IxleZaGrid1"), "ID_Objednavka", ID, 2)
+                r.Selected = True
+            Next
+            ' "Opravdu odstranit?" Yes; then No: only the selected items, not the whole order.
+            Dim Answers As New Queue(Of DialogResult)({DialogResult.Yes, DialogResult.No})
+            Dialogs(Sub() ClickTool(Toolbar(C, "UltraToolbarsManager1"), "Delete"),
+                    Sub(f) f.DialogResult = Answers.Dequeue)
+        End Using
+        Assert.Equal(5.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
+    End Sub
+
+    <Fact>
     Public Sub OBJEDNAVKY_REALIZACE_ListsWhatRemainsToDeliver()
         Dim ID = CustomerOrder(10, 5)
         Value("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Dodano=4 WHERE ID_Objednavka=@ID AND Mnozstvi=10", ID)

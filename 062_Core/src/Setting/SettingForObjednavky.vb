@@ -1,6 +1,6 @@
 Namespace Setting
 ''' <summary>
-''' Nastaveni objednavek odberatelu (radky Z_SYSTEM_GLOBAL_SETTING 100053001-100053003): kolik dni
+''' Nastaveni objednavek odberatelu (radky Z_SYSTEM_GLOBAL_SETTING 100053070-100053072): kolik dni
 ''' zpet plati objednavka pro realizaci, zda realizace pocita se zamenitelnosti skupin jen u
 ''' dodavatelu s globalnim cenotvorbou (GPC), zda realizace ukazuje skladove pozice.
 ''' </summary>
@@ -19,21 +19,21 @@ Public Class SettingForObjednavky
     ''' <summary>Pocet dni, po ktere je prijata objednavka platna pro realizaci.</summary>
     Public Shared ReadOnly Property DobaPlatnostiObjednavky() As Integer
         Get
-            Return CInt(Val(Hodnota(100053001)))
+            Return CInt(Val(Hodnota(100053070)))
         End Get
     End Property
 
     ''' <summary>Realizace bere zbozi skupiny jako zamenitelne jen u dodavatelu s Price_GlobalPricing.</summary>
     Public Shared ReadOnly Property PriRealizaciZohlednovatZamenitelnostDleGPCDodavatelu() As Boolean
         Get
-            Return Val(Hodnota(100053002)) = 1
+            Return Val(Hodnota(100053071)) = 1
         End Get
     End Property
 
     ''' <summary>Seznam realizace ukazuje skladove pozice skupin.</summary>
     Public Shared ReadOnly Property VRealizaciZobrazovatPozice() As Boolean
         Get
-            Return Val(Hodnota(100053003)) = 1
+            Return Val(Hodnota(100053072)) = 1
         End Get
     End Property
 
