@@ -44,9 +44,9 @@ Public Class EDIDodavateleTests
     End Sub
 
 #Region "Helpers"
-    ''' <summary>The services' ports follow the run's database port, so runs in several checkouts do not share one.</summary>
+    ''' <summary>The services' ports follow the run's database port, four apart for each, so runs in several checkouts (database ports one apart) do not share one.</summary>
     Private Shared Function Port(n As Integer) As Integer
-        Return CInt(If(Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT"), "14330")) + 1000 + n
+        Return 20000 + (CInt(If(Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT"), "14330")) Mod 1000) * 4 + n
     End Function
 
     ' Each service answers on one port for the whole run; a test hands it its own store.
