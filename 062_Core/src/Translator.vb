@@ -131,4 +131,35 @@ Public Class Translator
                "WHEN " & NETCore.TaskScheduller.TaskSchedullerManager.TypSupplierPriceStatistics & " THEN N'Statistika nákupních cen' ELSE N'' END as " & [Alias]
     End Function
 
+    ''' <summary>SQL vyraz: nazev druhu objednavky (InterfaceDefinition.Enums.DruhObjednavky) hodnoty Vyraz, pojmenovany Alias.</summary>
+    Public Shared Function TSQLOrderMode(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return TSQLCase("isnull(" & Vyraz & ",0)", [Alias], {0, "Běžná", 1, "Skladová", 2, "Intradenní", 3, "Předzásilková", 4, "Příslib", 5, "Osobní", 6, "Skladová výrobce", 7, "Intradenní podřízená", 8, "Rezervace", 500, "Výroba"})
+    End Function
+
+    ''' <summary>SQL vyraz: stav polozky objednavky (Objednavky.Odberatele.DocItemState) hodnoty Vyraz, pojmenovany Alias.</summary>
+    Public Shared Function TSQLOrderState(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return TSQLCase(Vyraz, [Alias], {0, "Čeká", 1, "Částečně vydáno", 2, "Vyřízeno"})
+    End Function
+
+    ''' <summary>SQL vyraz: expedice polozky objednavky (Objednavky.Odberatele.DocItemExpType) hodnoty Vyraz, pojmenovany Alias.</summary>
+    Public Shared Function TSQLOrderExpType(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return TSQLCase(Vyraz, [Alias], {0, "Bez zboží", 1, "Čeká na zboží", 2, "K expedici"})
+    End Function
+
+    Private Shared Function TSQLCase(ByVal Vyraz As String, ByVal [Alias] As String, ByVal CisloNazev() As Object) As String
+        Dim q As String = "CASE " & Vyraz
+        For i As Integer = 0 To CisloNazev.Length - 1 Step 2
+            q &= " WHEN " & CisloNazev(i) & " THEN N'" & Ixleza.Controls.TSaver.TranslateObject(CisloNazev(i + 1)) & "'"
+        Next
+        Return q & " ELSE N'' END AS [" & [Alias] & "]"
+    End Function
+
+    ''' <summary>SQL vyraz: nazev typu konecneho dokladu objednavky (OBJEDNAVKY.FinalDocumentType) hodnoty Vyraz; s prazdnym Alias bez pojmenovani.</summary>
+    Public Shared Function TSQLOrderFinalDocumentType(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Dim q As String = TSQLCase(Vyraz, "", {0, "Dle nastavení", 1, "Dodací list", 2, "Faktura", 3, "Paragon"})
+        q = q.Substring(0, q.LastIndexOf(" AS ["))
+        If [Alias] = "" Then Return "(" & q & ")"
+        Return q & " AS [" & [Alias] & "]"
+    End Function
+
 End Class

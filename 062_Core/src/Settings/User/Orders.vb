@@ -1,13 +1,24 @@
 Namespace Settings.User
 ''' <summary>
 ''' Osobni nastaveni objednavek (GLOBAL_Setting_User): po prijeti objednavky z e-shopu ukazat jeji
-''' dialog (hlavni okno 020). Nenastavene = ne.
+''' dialog (hlavni okno 020); realizace objednavek: seskupit seznam podle zakaznika, zobrazovat i
+''' nedostupne polozky. Nenastavene = ne.
 ''' </summary>
 Public Class Orders
     Friend Const ID_ShowDialogOnEshopOrderReceived As Integer = 30000048
+    Friend Const SET_Realizace_SeskupitPodleZakaznika As Integer = 30000070
+    Friend Const SET_Realizace_ZobrazovatNedostupne As Integer = 30000071
 
     Public Shared Function ShowDialogOnEshopOrderReceived(ByVal IDUzivatel As Integer) As Boolean
         Return UserInterface.Hodnota(ID_ShowDialogOnEshopOrderReceived, IDUzivatel)
+    End Function
+
+    Public Shared Function Realizace_SeskupitPodleZakaznika(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(SET_Realizace_SeskupitPodleZakaznika, IDUzivatel)
+    End Function
+
+    Public Shared Function Realizace_ZobrazovatNedostupne(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(SET_Realizace_ZobrazovatNedostupne, IDUzivatel)
     End Function
 End Class
 End Namespace

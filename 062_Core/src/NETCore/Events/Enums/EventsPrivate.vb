@@ -17,6 +17,8 @@ Public Enum EventsPrivate
     DeliveryNote_Changed = 9
     ''' <summary>Zmena databaze (052 ctlDoklady nacte seznam znovu).</summary>
     DatabaseChanged = 10
+    ''' <summary>Zmena dat (053 ctlObjednavky nacte seznam znovu).</summary>
+    RefreshData = 13
     ''' <summary>Protokol behu automatu EDI (023 PCL.EDIAutomatedImport).</summary>
     EDIAutomaterProtocol = 11
     ''' <summary>Vyhlaseni aktualizace dat (seznam prijemek 009 nacte seznam znovu).</summary>

@@ -15,15 +15,5 @@ Partial Public Class Polozka
         End Try
     End Function
 
-    ''' <summary>Odstrani polozku ID z objednavky (Zpravy a Zamek jen predava volajici).</summary>
-    Public Shared Sub Delete(ByVal ID As Integer, ByVal Zpravy As Boolean, ByVal Zamek As Boolean)
-        Dim cm As New SqlCommand("DELETE FROM OBJEDNAVKY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
-    End Sub
 End Class
 End Namespace
