@@ -924,6 +924,8 @@ Public Class IFormMainBar
         ' 008's import designers: no preset range.
         Normal = 0
         StartCurrentMonth = CurrentMonth
+        ' Editor vydejky (052): rocni rozsah, jako posledni rok.
+        Roky = LastYear
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

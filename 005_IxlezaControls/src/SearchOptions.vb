@@ -81,4 +81,6 @@ Public Enum SearchOptions
     Anywhere = Contains
     ' Rucni fakturace vydejek (052): hledani v celem textu.
     Conatining = Contains
+    ' Editor vydejky (052): vychozi hledani, StartWith.
+    NazevProjektu = StartWith
 End Enum

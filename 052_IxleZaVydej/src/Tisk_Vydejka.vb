@@ -47,21 +47,21 @@ Public Class Tisk_Vydejka
     Private Sub Nacist()
         Try
             Dim colKontakty As SortedList(Of String, PartnerContactInfo)
-            iIDOdberatel = Vydejka.IDOdberatel(iIDDoklad)
+            iIDOdberatel = Warehouse.Vydejka.IDOdberatel(iIDDoklad)
 
-            iIDPrijemce = Vydejka.IDPrijemce(iIDDoklad)
-            iIDDopravniSluzba = Vydejka.IDDoprava(iIDDoklad)
-            iIDFormaUhrady = Vydejka.IDFormaUhrady(iIDDoklad)
+            iIDPrijemce = Warehouse.Vydejka.IDPrijemce(iIDDoklad)
+            iIDDopravniSluzba = Warehouse.Vydejka.IDDoprava(iIDDoklad)
+            iIDFormaUhrady = Warehouse.Vydejka.IDFormaUhrady(iIDDoklad)
             ' The carrier is derived from the delivery service together with the payment form.
             iIDDoprava = Doprava.DopravakDopravniSluzbe(iIDDopravniSluzba, iIDFormaUhrady)
 
             Chk_NakList.Checked = Doprava.PackingListGenerate(iIDDopravniSluzba)
-            iCastkaCizi = Vydejka.CastkaCizi(iIDDoklad)
+            iCastkaCizi = Warehouse.Vydejka.CastkaCizi(iIDDoklad)
             Application.DoEvents()
 
             ' Foreign notes start from a different base template. The recipient's partner default
             ' for delivery notes is passed as well.
-            Select Case Vydejka.JeZahranicni(iIDDoklad)
+            Select Case Warehouse.Vydejka.JeZahranicni(iIDDoklad)
                 Case False
                     GetList_AvailableDocs2(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejkaDodaciList), Partner.DefaultPrintReportForGroup(iIDPrijemce, Partner.DefaultReportGroup.DodacíListyVýdejky))
                 Case True
@@ -146,21 +146,21 @@ Public Class Tisk_Vydejka
     Public Sub Print()
         ' The receivables and bonus-point snapshot is saved only before the first print. It must
         ' run before Tisknuto is set to True below, or the note is never snapshotted.
-        If Not Vydejka.Tisknuto(iIDDoklad) Then
-            Vydejka.UlozitDoVydejkyAktualniStavPohledavekaBonusovychBodu(iIDDoklad)
+        If Not Warehouse.Vydejka.Tisknuto(iIDDoklad) Then
+            Warehouse.Vydejka.UlozitDoVydejkyAktualniStavPohledavekaBonusovychBodu(iIDDoklad)
         End If
         If Not ChkNetiskDoklad.Checked Then
             If Core.Printing.Print.Print(CboDokument.SelectedItem.DataValue, "Výdejka", iIDDoklad, "", "", "", "", Core.CurrentConnection.mdCurrent.User.UserName, CboTiskarna.SelectedItem.DataValue, nm_Kopie.Value, "", "", Core.Enums.PrinterUseTCPServer.Default) Then
 
                 ' The note counts as printed only when the print call reports success.
-                Vydejka.Tisknuto(iIDDoklad) = True
+                Warehouse.Vydejka.Tisknuto(iIDDoklad) = True
 
 
             End If
 
         End If
         If Chk_NakList.Checked Then
-            Dim sCislo As String = Vydejka.Cislo(iIDDoklad)
+            Dim sCislo As String = Warehouse.Vydejka.Cislo(iIDDoklad)
 
             ' A freight sheet record is created every time the box is checked, even when the sheet
             ' itself is not printed below. Its barcode is tied to this new record.
@@ -200,7 +200,7 @@ Public Class Tisk_Vydejka
                 Dim PrilohaODB_EDO As String = ""
                 Dim PrilohaODB_Polozky As String = ""
                 If PrintEmailAttachment1.SendPDF Then
-                    PrilohaODB = Core.Printing.Print.CreatePDF(CboDokument.SelectedItem.DataValue, Val(iIDDoklad), "", "", "", "", Core.Printing.Enums.QryType.Vydejka, "Výdejka " & Vydejka.Cislo(iIDDoklad) & " ")
+                    PrilohaODB = Core.Printing.Print.CreatePDF(CboDokument.SelectedItem.DataValue, Val(iIDDoklad), "", "", "", "", Core.Printing.Enums.QryType.Vydejka, "Výdejka " & Warehouse.Vydejka.Cislo(iIDDoklad) & " ")
                 End If
                 If PrintEmailAttachment1.SendEDI Then
                     PrilohaODB_EDO = IxleZa.EDI.Export.IxlezaNET.DodaciListy.ExportToIxlezaXML(iIDDoklad, True)
@@ -249,7 +249,7 @@ Public Class Tisk_Vydejka
         ' The template is remembered when the note was printed or emailed, since both use the
         ' selected template.
         If Not ChkNetiskDoklad.Checked Or chkSendByEmail.Checked Then
-            Vydejka.IDLastReport(iIDDoklad) = CboDokument.SelectedItem.DataValue
+            Warehouse.Vydejka.IDLastReport(iIDDoklad) = CboDokument.SelectedItem.DataValue
         End If
     End Sub
 
@@ -323,7 +323,7 @@ Public Class Tisk_Vydejka
     Private Sub BtnNahled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNahled.Click
         Try
 
-            Core.Printing.Print.NahledTisk(CboDokument.SelectedItem.DataValue, Val(iIDDoklad), "", "", "", "", CboTiskarna.SelectedItem.DisplayText, Core.Printing.Enums.QryType.ID, "Vydejka " & Vydejka.Cislo(iIDDoklad))
+            Core.Printing.Print.NahledTisk(CboDokument.SelectedItem.DataValue, Val(iIDDoklad), "", "", "", "", CboTiskarna.SelectedItem.DisplayText, Core.Printing.Enums.QryType.ID, "Vydejka " & Warehouse.Vydejka.Cislo(iIDDoklad))
         Catch ex As Exception
             HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try

@@ -32,7 +32,7 @@ Public Class frmCustomerConfirmation
             ' list stays empty.
             If reader.Read Then
                 ' naplneni listu volbami
-                UI.FillListOfCustomerDeliveryConfirmationStatus(Me.cboStav, Val(reader("IDCustomerConfirmation") & ""))
+                NETCore.Warehouse.UI.FillListOfCustomerDeliveryConfirmationStatus(Me.cboStav, Val(reader("IDCustomerConfirmation") & ""))
 
                 ' naplneni datumu posledni zmeny
                 If Not IsDBNull(reader("IDCustomerConfirmationDate")) Then

@@ -56,7 +56,7 @@ Public Class frmVydejka_Editor
 				End Select
 				lblDocumentInfo.Text = "Položky dokladu: " & Zkratka & " - " & Doklady.Vydane.Doklad.CisloDokladu(IDDokument)
 			Case TypZobrazeni.Vydejka
-				lblDocumentInfo.Text = "Položky výdejky: " & Vydejka.Cislo(IDDokument)
+				lblDocumentInfo.Text = "Položky výdejky: " & Warehouse.Vydejka.Cislo(IDDokument)
 		End Select
 
 		Nacist()
@@ -548,7 +548,7 @@ Public Class frmVydejka_Editor
 		End If
 
 		' Kontrola, zda se nejedná o uzamčenou účetní periodu
-		If iZobrazit = TypZobrazeni.Vydejka AndAlso Vydejka.IsPeriodLocked(iIDDokument) = True Then
+		If iZobrazit = TypZobrazeni.Vydejka AndAlso Warehouse.Vydejka.IsPeriodLocked(iIDDokument) = True Then
 			Ixleza.Controls.UI.MsgboxTranslated("Položku výdejky nelze odstranit. Výdejka se nachází v uzamčené účetní periodě.", MsgBoxStyle.Information)
 			Exit Sub
 		End If

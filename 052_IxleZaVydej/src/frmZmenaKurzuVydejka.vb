@@ -63,11 +63,11 @@ Public Class frmZmenaKurzuVydejka
         'prepocti polozky
         If PrepocetPolozekKurzem(iIDVydejka, IIf(optPonechatCizi.Checked = True, ZpusbZmenyKurzu.NechatCastkyVCizi, ZpusbZmenyKurzu.PrepocitatCastkyNaZaklMenu), Me.nm_Kurz2.Value) Then
             If cboMenaNova.SelectedItem.DataValue > 0 Then
-                Database.Values.DBValue_Integer(iIDVydejka, Database.Enums.Table.Prijemky, "ID_Mena_Cizi", 0, False) = cboMenaNova.SelectedItem.DataValue
+                Database.Values.DBValue_Integer(iIDVydejka, Database.Values.Table.Prijemky, "ID_Mena_Cizi", 0, False) = cboMenaNova.SelectedItem.DataValue
                 If iIDMena <> cboMenaNova.SelectedItem.DataValue Then
-                    Database.Values.DBValue_Double(iIDVydejka, Database.Enums.Table.Prijemky, "Kurz", 0) = Database.cSQLnum(Me.nm_Kurz2.Value)
+                    Database.Values.DBValue_Double(iIDVydejka, Database.Values.Table.Prijemky, "Kurz", 0) = Database.cSQLnum(Me.nm_Kurz2.Value)
                 Else
-                    Database.Values.DBValue_Double(iIDVydejka, Database.Enums.Table.Prijemky, "Kurz", 0) = Database.cSQLnum(1)
+                    Database.Values.DBValue_Double(iIDVydejka, Database.Values.Table.Prijemky, "Kurz", 0) = Database.cSQLnum(1)
                 End If
             End If
         End If

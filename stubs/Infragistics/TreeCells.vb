@@ -120,6 +120,8 @@ Namespace Infragistics.Win.UltraWinTree
     End Enum
     Public Enum ColumnAutoSizeMode
         [Default] = 0 : None : VisibleNodes : AllNodes : AllNodesWithDescendants : VisibleRows
+        ' Sirka podle sourozeneckych uzlu (052 frmFakturace_Dobropisy).
+        SiblingNodesOnly
     End Enum
     Public Enum LayoutSizing
         [Default] = 0 : None : Horizontal : Vertical : Both : Resizable : Synchronized

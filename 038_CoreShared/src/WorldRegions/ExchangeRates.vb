@@ -75,6 +75,8 @@ Public Class ExchangeRates
         FromSettingsCurrencyRelation = BuyPriceCalculation
         ' 022's import of groups: the rate of a supplier's purchase prices for new product cards.
         MarketingProduct_Create_import = BuyPriceCalculation
+        ' Kurz prodeje odberateli vydejky (052 frmZmenaKurzuVydejka).
+        IntenalKurzHds = SellInvoice
     End Enum
 
     ''' <summary>

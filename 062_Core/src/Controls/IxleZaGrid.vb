@@ -956,4 +956,9 @@ Public Class IxleZaGrid
     Public Sub LoadData(ByVal SQL As String, ByVal SQLChild As String)
         LoadDataAsyncMultiBand(SQL, SQLChild, "ID", "ID_PolozkaZdroj")
     End Sub
+
+    ''' <summary>Nacte dve urovne (SQL1 nadrizene, SQL2 podrizene radky) svazane sloupci ParentColumn a ChildColumn.</summary>
+    Public Sub LoadData(ByVal SQL1 As String, ByVal SQL2 As String, ByVal ParentColumn As String, ByVal ChildColumn As String, ByVal KeepSelection As Boolean)
+        LoadDataAsyncMultiBand(SQL1, SQL2, ParentColumn, ChildColumn, KeepSelection)
+    End Sub
 End Class

@@ -98,5 +98,12 @@ Public Class SettingForSkladProdukty
             Core.Shared.Database.Close(cmScl)
         End Set
     End Property
+
+    ''' <summary>Vytistena vydejka se uzamkne proti zmenam (radek 200013060 = 1).</summary>
+    Public Shared ReadOnly Property UzamknoutDokladPoTisku() As Boolean
+        Get
+            Return Val(Value(200013060)) = 1
+        End Get
+    End Property
 End Class
 End Namespace

@@ -64,7 +64,7 @@ Partial Class Add_Polozka_Zbozi
         Me.Label7 = New Ixleza.Controls.ILabel
         Me.UltraLabel2 = New Ixleza.Controls.ILabel
         Me.TxtPoznamka = New Ixleza.Controls.ITextEditor
-        Me.CtlCeny1 = New IxleZa.Vydej.Forms.Vydejky.ctlCeny
+        Me.CtlCeny1 = New IxleZa.Vydej.ctlCeny
         Me.Panel6 = New System.Windows.Forms.Panel
         Me.btnPravidla = New Ixleza.Controls.IStandardButton
         Me.UltraLabel7 = New Ixleza.Controls.ILabel

@@ -470,7 +470,7 @@ Public Class Add_Polozka_Zbozi
         ' Stock is checked only for new lines that issue goods. Receipt lines and edited lines are
         ' not checked. A larger quantity is reset to the available amount.
         If AddNewMode AndAlso Not chkMinusem.Checked Then
-            Dim zustatekData As Warehouse.SkladoveKarty.ZustatekSkladoveKarty = Core.NETCore.Warehouse.SkladoveKarty.Karta.MJZustatek( _
+            Dim zustatekData As [Shared].NETCore.Sklad.SkladoveKarty.ZustatekSkladoveKarty = Core.NETCore.Warehouse.SkladoveKarty.Karta.MJZustatek( _
             Me.CtlProductGroup1.IDPodprodukt, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad)
             If CtlCeny1.Mnozstvi > zustatekData.MJDispozice Then
                 Cancel = True

@@ -96,7 +96,7 @@ Public Class Add_Polozka_text
         TxtPolozka.Text = Trim(rs.Item("Nazev_2") & "")
         ' The minus flag is taken from the sign of the stored quantity. Concatenating with ""
         ' turns a DB null into an empty string before the check.
-        If cSysnum(rs.Item("Mnozstvi_Vydej") & "") < 0 Then
+        If Database.cSysnum(rs.Item("Mnozstvi_Vydej") & "") < 0 Then
           chkMinusem.Checked = True
         Else
           chkMinusem.Checked = False
@@ -196,7 +196,7 @@ Public Class Add_Polozka_text
   End Function
 
   Private Sub DeleteOnCancelNew()
-    DeleteRecord("DOKLADY_Polozky", iID, False, "")
+    Database.DeleteRecord("DOKLADY_Polozky", iID, False, "")
   End Sub
 
   ''' <summary>

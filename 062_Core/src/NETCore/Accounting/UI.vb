@@ -122,5 +122,12 @@ Public Class UI
         Dim t As DataTable = Tabulka("SELECT ID_Zaloha FROM DOKLADY_VAZBY_Zalohy WHERE ID=@P0", ID)
         Return EditPredkontace_Doklad(If(t.Rows.Count = 0, -1, CInt(Val(t.Rows(0)(0) & ""))))
     End Function
+
+    ''' <summary>Predkontace polozky ID vydejky nebo prijemky: zapisy deniku jejiho skladoveho dokladu k potvrzeni.</summary>
+    Public Shared Function EditPredkontace_PolozkaPrijemky(ByVal ID As Integer) As DialogResult
+        Using f As Form = Okno("Předkontace skladového dokladu", New GUI.Ucto_Denik_Likvidace, Warehouse.Polozka.IDSkladovyDoklad(ID), Enums.TypVazbyDeniku.Vydejka, True)
+            Return f.ShowDialog()
+        End Using
+    End Function
 End Class
 End Namespace

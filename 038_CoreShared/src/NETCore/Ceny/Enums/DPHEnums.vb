@@ -12,6 +12,8 @@ Public Enum RefferencePriceLevel
     SollaviaCena = 1
     ProjektovaCena = 2
     SkupinovaCena = GroupLevel1
+    ' Pravidlo referencni ceny skupiny pro polozku vydejky (052 Forms.Vydejky.Add_Polozka_Zbozi), jako prvni uroven.
+    SkupinovyPodnikovy = GroupLevel1
 End Enum
 
 ''' <summary>

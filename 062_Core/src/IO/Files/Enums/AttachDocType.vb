@@ -56,5 +56,8 @@ Public Enum AttachDocType
     P_Prijmout = Dokument
     ''' <summary>Objednavka u dodavatele (053).</summary>
     IO_Suppliers = 30
+    ''' <summary>Prilohy a poznamky vydejky (052 Vydejka).</summary>
+    Vydejka = 60
+    _07Vydejka = Vydejka
 End Enum
 End Namespace

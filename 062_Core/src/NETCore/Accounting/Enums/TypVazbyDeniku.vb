@@ -9,5 +9,7 @@ Public Enum TypVazbyDeniku
     Doklady = FinancniCeny
     Doklad = FinancniCeny
     InterniDoklad = FinancniCeny
+    ''' <summary>Vydejka (DOKLADY_Prijemky.ID), jejiz denik ukazuje editor vydejky (052).</summary>
+    Vydejka = 60
 End Enum
 End Namespace

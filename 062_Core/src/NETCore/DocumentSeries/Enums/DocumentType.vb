@@ -39,5 +39,8 @@ Public Enum DocumentType
     NABIDKY_ODBERATELUM = Core.[Shared].DocumentSeries.Enums.DocumentType.NabidkaOdberateli
     ''' <summary>Objednavky u dodavatelu (053).</summary>
     IO_Suppliers = 530001
+    ''' <summary>Vydejka / dodaci list (052 Vydejka): docasne cislo noveho a konecne pri ulozeni.</summary>
+    VydejkaDodaciList = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Vydejka
+    Type_3000_VydejkaSkladova = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Vydejka
 End Enum
 End Namespace

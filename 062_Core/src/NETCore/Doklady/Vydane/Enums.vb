@@ -134,6 +134,12 @@ Namespace NETCore.Doklady.Vydane.Enums
         Velkoobchod = 1001
         Maloobchod = 1002
         Pokladni = 1003
+        ''' <summary>Bezna polozka zbozi vydejky (052 Add_Polozka_Zbozi ji zapisuje do ID_Typ a ctlPolozkyVydejky ji otevira jako zbozi).</summary>
+        Bezny = Zbozi
+        ''' <summary>Cenova rada textove polozky vydejky (052 Add_Polozka_text); do DOKLADY_Polozky se neuklada.</summary>
+        Vydejka = 60
+        ''' <summary>Polozka vydejky prevzata z objednavky; edituje se jako zbozi.</summary>
+        PolozkaObjednavky = 61
     End Enum
 
     ''' <summary>Smer pohybu polozky dokladu (DOKLADY_Polozky.ID_DruhPohybu): prijem 1 (zaloha), vydej 2.</summary>

@@ -15,5 +15,7 @@ Public Enum PravniForma
     _None = 0
     FO = 1
     PO = 2
+    ''' <summary>OSVC i fyzicke osoby (052 PCLVydejky.Add); seznam partneru pro ne nema zvlastni omezeni a ukaze vsechny.</summary>
+    OSVC_i_FO = 60
 End Enum
 End Namespace

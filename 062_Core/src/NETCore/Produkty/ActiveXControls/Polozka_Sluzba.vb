@@ -12,6 +12,8 @@ Public Class Polozka_Sluzba
         velkoobchodní = 1
         ''' <summary>Cena podle mnozstvi (navrhar 052 Add_Polozka_Sluzba).</summary>
         CenaMnozstevni = 2
+        ''' <summary>Cena z nabidky (navrhar 052 Forms.Vydejky.Add_Polozka_Sluzba).</summary>
+        Nabidkova = 60
     End Enum
 
     Public Event OnKartaChange(ByVal cSluzbaID As Integer)

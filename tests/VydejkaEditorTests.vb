@@ -1,0 +1,208 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' 052 Vydej, the delivery-note editor on the SQL Server stand-in: VYDEJKY's Add through
+''' PCLVydejky (the partner list, Core Warehouse.Vydejka.Create, the editor Vydejka), items added
+''' in the editor's item list (ctlPolozkyVydejky and its goods dialog Forms.Vydejky.Add_Polozka_Zbozi)
+''' and written to stock on OK, the note reopened through PCLVydejky.Open and an item edited.
+''' </summary>
+<Collection("Start")>
+Public Class VydejkaEditorTests
+    Implements IDisposable
+
+    Private ReadOnly Partner As Integer
+    Private ReadOnly Karty As New List(Of Integer)
+    ''' <summary>Messages shown while a test ran (message boxes, answered Yes, and other windows).</summary>
+    Private ReadOnly Zpravy As New List(Of String)
+    ''' <summary>What the goods dialog enters next: product code, quantity, unit price.</summary>
+    Private ReadOnly Zbozi As New Queue(Of (String, Double, Double))
+    ''' <summary>What is done in the editor when it opens.</summary>
+    Private Editor As Action(Of Form)
+    Private ZrusitSeznam As Boolean
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CoreProperties.CoreInfo.State = Core.Enums.SystemState.AP_WORKING
+        ' As 020's MapClasses hands them in.
+        Core.NETCore.Partneri.Partner.SetNew(Ixleza.Partneri.PCLInterface_Partneri.GetNew)
+        Core.NETCore.Warehouse.Vydejka.SetNew(IxleZa.Vydej.PCLVydejky.GetNew)
+        Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Mena) VALUES (N'T052F odběratel', 0, 1) SELECT SCOPE_IDENTITY()"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim Vydejky = "(SELECT ID FROM DOKLADY_Prijemky WHERE ID_Dodavatel=" & Partner & ")"
+        Value("DELETE FROM DOKLADY_Polozky_Storno WHERE ID_Prijemka IN " & Vydejky)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka IN " & Vydejky)
+        Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", Partner)
+        For Each K In Karty
+            Value("DELETE FROM SKLAD_Produkty WHERE ID=(SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@ID)", K)
+            Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", K)
+        Next
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+    End Sub
+
+    ''' <summary>A product with code Kod and its stock card in the session's warehouse with Stav pieces.</summary>
+    Private Function Karta(Kod As String, Stav As Double) As Integer
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (2, N'" & Kod & "') SELECT SCOPE_IDENTITY()"))
+        Dim ID = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, " & Stav & ", 40) SELECT SCOPE_IDENTITY()", Produkt))
+        Karty.Add(ID)
+        Return ID
+    End Function
+
+    Private Shared Sub ClickTool(Owner As Control, Key As String)
+        Dim Bar = DirectCast(Owner.GetType.GetProperty("UltraToolbarsManager1", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Owner), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+        GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action; each modal window it opens is handled once: the partner list picks the partner
+    ''' (or is cancelled), the editor runs Editor, the goods dialog enters the next of Zbozi, a message
+    ''' box is noted and answered Yes. An editor shown without a modal loop is handled afterwards.
+    ''' </summary>
+    Private Sub Ridit(Action As Action)
+        Dim Videno As New List(Of Form)
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not Videno.Contains(x))
+                                      If f Is Nothing Then Return
+                                      Videno.Add(f)
+                                      f.BeginInvoke(New MethodInvoker(Sub() Krok(f)))
+                                  End Sub
+            Tick.Start()
+            Action()
+            Dim Otevreny = Application.OpenForms.OfType(Of IxleZa.Vydej.Vydejka).FirstOrDefault(Function(x) x.Visible AndAlso Not Videno.Contains(x))
+            If Otevreny IsNot Nothing Then Editor(Otevreny)
+            Application.DoEvents()
+            Tick.Stop()
+        End Using
+    End Sub
+
+    Private Sub Krok(f As Form)
+        If TypeOf f Is Ixleza.Partneri.UI_Seznam Then
+            If ZrusitSeznam Then f.DialogResult = DialogResult.Cancel : Return
+            Dim Grd = Find(Of Core.IxleZaGrid)(f, "Grd")
+            Cekej(Function() Grd.Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = Partner))
+            Grd.Selected.Rows.Clear()
+            Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = Partner).Selected = True
+            Find(Of Button)(f, "BtnOK").PerformClick()
+        ElseIf TypeOf f Is IxleZa.Vydej.Vydejka Then
+            Editor(f)
+        ElseIf TypeOf f Is IxleZa.Vydej.Forms.Vydejky.Add_Polozka_Zbozi Then
+            Dim Z = Zbozi.Dequeue
+            Dim Skupina = Find(Of Core.ctlProductGroup)(f, "CtlProductGroup1")
+            If Z.Item1 <> "" Then
+                Skupina.GroupCode = Z.Item1
+                Skupina.Hledat()
+            End If
+            Dim Ceny = Find(Of IxleZa.Vydej.ctlCeny)(f, "CtlCeny1")
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboSazbaDPH").Value = 1
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboMJednotky").Value = 3
+            Ceny.Mnozstvi = Z.Item2
+            Ceny.CenaMO = Z.Item3
+            Find(Of Button)(f, "BtnOK").PerformClick()
+        ElseIf f.GetType.Name.Contains("MessageBox") Then
+            Zpravy.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+            f.DialogResult = DialogResult.Yes
+        Else
+            Zpravy.Add(f.GetType.Name & ": " & f.Text)
+            f.Close()
+        End If
+    End Sub
+
+    Private Shared Function Polozky(Editor As Form) As IxleZa.Vydej.ctlPolozkyVydejky
+        Return Find(Of IxleZa.Vydej.ctlPolozkyVydejky)(Editor, "AX_Vydejka_Polozky1")
+    End Function
+
+    ''' <summary>
+    ''' VYDEJKY's Add (PCLVydejky.Add): the partner picked from the list, two goods items added in the
+    ''' editor and written to stock on OK (the editor asks first); reopened from the list
+    ''' (PCLVydejky.Open), the first item's quantity is changed in its dialog.
+    ''' </summary>
+    <Fact>
+    Public Sub VYDEJKY_Add_MakesANoteOfTwoItemsInTheEditorThenReopenedAndEdited()
+        Dim K1 = Karta("T052F-1", 10), K2 = Karta("T052F-2", 10)
+        Zbozi.Enqueue(("T052F-1", 2, 100))
+        Zbozi.Enqueue(("T052F-2", 3, 50))
+        Editor = Sub(f)
+                     Polozky(f).Add(Core.NETCore.Doklady.Vydane.Enums.TypPolozky.Zbozi)
+                     Polozky(f).Add(Core.NETCore.Doklady.Vydane.Enums.TypPolozky.Zbozi)
+                     Find(Of Control)(f, "TxtPoznamka").Text = "Dodat ráno"
+                     Find(Of Button)(f, "BtnOK").PerformClick()
+                 End Sub
+        Using F = New IxleZa.Vydej.frmVydejky
+            F.Show()
+            Application.DoEvents()
+            Ridit(Sub() ClickTool(Find(Of IxleZa.Vydej.ctlVydejky)(F, "AX_Seznam_Vydejky1"), "Add"))
+        End Using
+        Dim ID = CInt(Value("SELECT max(ID) FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", Partner))
+        Assert.Single(Zpravy)
+        Assert.Equal("Dodat ráno", CStr(Value("SELECT Poznamka FROM DOKLADY_Prijemky WHERE ID=@ID", ID)))
+        Dim Radky = "SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID AND PrijmutoNaSklad=1 AND "
+        Assert.Equal(1, CInt(Value(Radky & "ID_SkladKarta=" & K1 & " AND Mnozstvi_Vydej=2 AND Cena_MJ_PoSleve=100", ID)))
+        Assert.Equal(1, CInt(Value(Radky & "ID_SkladKarta=" & K2 & " AND Mnozstvi_Vydej=3 AND Cena_MJ_PoSleve=50", ID)))
+        Assert.Equal(350.0, Core.NETCore.Warehouse.Vydejka.Castka(ID))
+
+        Zbozi.Enqueue(("", 4, 100))
+        Editor = Sub(f)
+                     Dim Grd = Polozky(f).Grd
+                     Cekej(Function() Grd.Rows.Count = 2)
+                     Grd.Selected.Rows.Clear()
+                     Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID_SkladKarta").Value) = K1).Selected = True
+                     ClickTool(Polozky(f), "Edit")
+                     Find(Of Button)(f, "BtnOK").PerformClick()
+                 End Sub
+        Ridit(Sub() Core.NETCore.Warehouse.Vydejka.GetNew.Open(ID))
+        Assert.Equal(1, CInt(Value(Radky & "ID_SkladKarta=" & K1 & " AND Mnozstvi_Vydej=4", ID)))
+        Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", ID)))
+        Assert.Single(Zpravy)
+    End Sub
+
+    ''' <summary>PCLVydejky.Add with the partner list cancelled makes no delivery note and gives -1.</summary>
+    <Fact>
+    Public Sub PCLVydejky_Add_WithoutAPartnerMakesNoNote()
+        Dim Pocet = CInt(Value("SELECT count(*) FROM DOKLADY_Prijemky"))
+        ZrusitSeznam = True
+        Dim R As Integer
+        Ridit(Sub() R = Core.NETCore.Warehouse.Vydejka.GetNew.Add())
+        Assert.Equal(-1, R)
+        Assert.Equal(Pocet, CInt(Value("SELECT count(*) FROM DOKLADY_Prijemky")))
+    End Sub
+
+    ''' <summary>A delivery note of the partner with one goods item not yet written to stock.</summary>
+    Private Function Rozpracovana() As Integer
+        Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Dim ID = Core.NETCore.Warehouse.Vydejka.Create(Session, Partner, Partner, Core.NETCore.Warehouse.Enums.DruhVydeje.VydejkaMaterial, 1, False, -1)
+        Value("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_Doklad, Mnozstvi_Vydej, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, PrijmoutNaSklad, PrijmutoNaSklad) VALUES (@ID, 1, -1, 1, 10, 10, 1, 0)", ID)
+        Return ID
+    End Function
+
+    ''' <summary>Closing the editor with Storno drops the items not written to stock; the note stays.</summary>
+    <Fact>
+    Public Sub Editor_StornoDropsItemsNotWrittenToStock()
+        Dim ID = Rozpracovana()
+        Editor = Sub(f) Find(Of Button)(f, "BtnStorno").PerformClick()
+        Ridit(Sub() Core.NETCore.Warehouse.Vydejka.GetNew.Open(ID))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", ID)))
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM DOKLADY_Prijemky WHERE ID=@ID", ID)))
+    End Sub
+
+    ''' <summary>A cancelled note opens locked: OK and the item list are disabled.</summary>
+    <Fact>
+    Public Sub Editor_CancelledNoteOpensLocked()
+        Dim ID = Rozpracovana()
+        Value("UPDATE DOKLADY_Prijemky SET Je_Storno=1 WHERE ID=@ID", ID)
+        Dim Zamceno As Boolean
+        Editor = Sub(f)
+                     Zamceno = Not Find(Of Button)(f, "BtnOK").Enabled AndAlso Not Polozky(f).Enabled
+                     f.Close()
+                 End Sub
+        Ridit(Sub() Core.NETCore.Warehouse.Vydejka.GetNew.Open(ID))
+        Assert.True(Zamceno)
+    End Sub
+End Class
