@@ -14,6 +14,7 @@ Public Class VydejkaEditorTests
     Implements IDisposable
 
     Private ReadOnly Partner As Integer
+    Private ReadOnly Doprava As Integer
     Private ReadOnly Karty As New List(Of Integer)
     ''' <summary>Messages shown while a test ran (message boxes, answered Yes, and other windows).</summary>
     Private ReadOnly Zpravy As New List(Of String)
@@ -22,6 +23,8 @@ Public Class VydejkaEditorTests
     ''' <summary>What is done in the editor when it opens.</summary>
     Private Editor As Action(Of Form)
     Private ZrusitSeznam As Boolean
+    Private ReadOnly PredtimPartneri As Core.NETCore.Partneri.IxlezaInterface_Partner = Core.NETCore.Partneri.Partner.GetNew
+    Private ReadOnly PredtimVydejky As Core.NETCore.Warehouse.IxlezaInterface_Vydejky = Core.NETCore.Warehouse.Vydejka.GetNew
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
@@ -32,6 +35,8 @@ Public Class VydejkaEditorTests
         Core.NETCore.Partneri.Partner.SetNew(Ixleza.Partneri.PCLInterface_Partneri.GetNew)
         Core.NETCore.Warehouse.Vydejka.SetNew(IxleZa.Vydej.PCLVydejky.GetNew)
         Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Mena) VALUES (N'T052F odběratel', 0, 1) SELECT SCOPE_IDENTITY()"))
+        ' The editor offers the configured transports; one is configured here.
+        Doprava = CInt(Value("INSERT INTO DOPRAVA_CIS_SkupinyDoprav (NazevDopravy) VALUES (N'T052F osobní odběr') SELECT SCOPE_IDENTITY()"))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -44,13 +49,15 @@ Public Class VydejkaEditorTests
             Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", K)
         Next
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+        Value("DELETE FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@ID", Doprava)
+        Core.NETCore.Partneri.Partner.SetNew(PredtimPartneri)
+        Core.NETCore.Warehouse.Vydejka.SetNew(PredtimVydejky)
     End Sub
 
-    ''' <summary>A product with code Kod and its stock card in the session's warehouse with Stav pieces.</summary>
-    Private Function Karta(Kod As String, Stav As Double) As Integer
-        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (2, N'" & Kod & "') SELECT SCOPE_IDENTITY()"))
-        Dim ID = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, " & Stav & ", 40) SELECT SCOPE_IDENTITY()", Produkt))
-        Karty.Add(ID)
+    ''' <summary>A product with code Kod and its stock card in the session's warehouse with Stav pieces; gives the product.</summary>
+    Private Function Produkt(Kod As String, Stav As Double) As Integer
+        Dim ID = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (2, N'" & Kod & "') SELECT SCOPE_IDENTITY()"))
+        Karty.Add(CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, " & Stav & ", 40) SELECT SCOPE_IDENTITY()", ID)))
         Return ID
     End Function
 
@@ -107,7 +114,7 @@ Public Class VydejkaEditorTests
             Ceny.CenaMO = Z.Item3
             Find(Of Button)(f, "BtnOK").PerformClick()
         ElseIf f.GetType.Name.Contains("MessageBox") Then
-            Zpravy.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+            Zpravy.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)) & String.Join("/", Environment.StackTrace.Split(CChar(vbLf)).Where(Function(l) l.Contains("IxleZa.Vydej") OrElse l.Contains("Core.")).Take(4)))
             f.DialogResult = DialogResult.Yes
         Else
             Zpravy.Add(f.GetType.Name & ": " & f.Text)
@@ -126,7 +133,7 @@ Public Class VydejkaEditorTests
     ''' </summary>
     <Fact>
     Public Sub VYDEJKY_Add_MakesANoteOfTwoItemsInTheEditorThenReopenedAndEdited()
-        Dim K1 = Karta("T052F-1", 10), K2 = Karta("T052F-2", 10)
+        Dim P1 = Produkt("T052F-1", 10), P2 = Produkt("T052F-2", 10)
         Zbozi.Enqueue(("T052F-1", 2, 100))
         Zbozi.Enqueue(("T052F-2", 3, 50))
         Editor = Sub(f)
@@ -143,9 +150,10 @@ Public Class VydejkaEditorTests
         Dim ID = CInt(Value("SELECT max(ID) FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", Partner))
         Assert.Single(Zpravy)
         Assert.Equal("Dodat ráno", CStr(Value("SELECT Poznamka FROM DOKLADY_Prijemky WHERE ID=@ID", ID)))
-        Dim Radky = "SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID AND PrijmutoNaSklad=1 AND "
-        Assert.Equal(1, CInt(Value(Radky & "ID_SkladKarta=" & K1 & " AND Mnozstvi_Vydej=2 AND Cena_MJ_PoSleve=100", ID)))
-        Assert.Equal(1, CInt(Value(Radky & "ID_SkladKarta=" & K2 & " AND Mnozstvi_Vydej=3 AND Cena_MJ_PoSleve=50", ID)))
+        ' Written to stock: each item on its product's stock card in the session's warehouse.
+        Dim Radky = "SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID AND PrijmutoNaSklad=1 AND ID_SkladKarta=(SELECT min(ID) FROM SKLAD_Karty WHERE ID_Sklad=1 AND ID_Produkt=DOKLADY_Polozky.ID_Produkt) AND "
+        Assert.Equal(1, CInt(Value(Radky & "ID_Produkt=" & P1 & " AND Mnozstvi_Vydej=2 AND Cena_MJ_PoSleve=100", ID)))
+        Assert.Equal(1, CInt(Value(Radky & "ID_Produkt=" & P2 & " AND Mnozstvi_Vydej=3 AND Cena_MJ_PoSleve=50", ID)))
         Assert.Equal(350.0, Core.NETCore.Warehouse.Vydejka.Castka(ID))
 
         Zbozi.Enqueue(("", 4, 100))
@@ -153,12 +161,12 @@ Public Class VydejkaEditorTests
                      Dim Grd = Polozky(f).Grd
                      Cekej(Function() Grd.Rows.Count = 2)
                      Grd.Selected.Rows.Clear()
-                     Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID_SkladKarta").Value) = K1).Selected = True
+                     Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID_Produkt").Value) = P1).Selected = True
                      ClickTool(Polozky(f), "Edit")
                      Find(Of Button)(f, "BtnOK").PerformClick()
                  End Sub
         Ridit(Sub() Core.NETCore.Warehouse.Vydejka.GetNew.Open(ID))
-        Assert.Equal(1, CInt(Value(Radky & "ID_SkladKarta=" & K1 & " AND Mnozstvi_Vydej=4", ID)))
+        Assert.Equal(1, CInt(Value(Radky & "ID_Produkt=" & P1 & " AND Mnozstvi_Vydej=4", ID)))
         Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", ID)))
         Assert.Single(Zpravy)
     End Sub

@@ -25,6 +25,8 @@ Public Class VozidlaUI
             Database.Close(rd, cm)
         End Try
         Cbo.Value = IDSelected
+        ' Neni-li IDSelected v seznamu (polozka bez vozidla), zustane vybrana prvni polozka: ctlVozidlo cte SelectedItem.
+        If Cbo.SelectedItem Is Nothing AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
     End Sub
 
 End Class
