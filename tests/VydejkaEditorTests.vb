@@ -113,6 +113,11 @@ Public Class VydejkaEditorTests
             Ceny.Mnozstvi = Z.Item2
             Ceny.CenaMO = Z.Item3
             Find(Of Button)(f, "BtnOK").PerformClick()
+        ElseIf TypeOf f Is IxleZa.Vydej.frmCustomerConfirmation Then
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(f, "cboStav").Value = 2
+            Find(Of Control)(f, "txtVyhrady").Text = "Chybí jeden kus"
+            Find(Of Control)(f, "txtReseni").Text = "Doposláno"
+            Kliknout(Find(Of Control)(f, "btnOK"))
         ElseIf f.GetType.Name.Contains("MessageBox") Then
             Zpravy.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)) & String.Join("/", Environment.StackTrace.Split(CChar(vbLf)).Where(Function(l) l.Contains("IxleZa.Vydej") OrElse l.Contains("Core.")).Take(4)))
             f.DialogResult = DialogResult.Yes
@@ -120,6 +125,11 @@ Public Class VydejkaEditorTests
             Zpravy.Add(f.GetType.Name & ": " & f.Text)
             f.Close()
         End If
+    End Sub
+
+    ''' <summary>Clicks an IFormButton as the mouse does (it raises Click from MouseClick).</summary>
+    Private Shared Sub Kliknout(Tlacitko As Control)
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Tlacitko, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
     End Sub
 
     Private Shared Function Polozky(Editor As Form) As IxleZa.Vydej.ctlPolozkyVydejky
@@ -212,5 +222,21 @@ Public Class VydejkaEditorTests
                  End Sub
         Ridit(Sub() Core.NETCore.Warehouse.Vydejka.GetNew.Open(ID))
         Assert.True(Zamceno)
+    End Sub
+
+    ''' <summary>
+    ''' The customer's confirmation of a note (the editor's btnPotvrzeni, frmCustomerConfirmation)
+    ''' keeps the status chosen, the reservations and their solution, dated.
+    ''' </summary>
+    <Fact>
+    Public Sub Editor_CustomerConfirmationIsKeptWithTheNote()
+        Dim ID = Core.NETCore.Warehouse.Vydejka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Partner, Partner, Core.NETCore.Warehouse.Enums.DruhVydeje.VydejkaMaterial, 1, False, -1)
+        Editor = Sub(f)
+                     Kliknout(Find(Of Control)(f, "btnPotvrzeni"))
+                     Find(Of Button)(f, "BtnStorno").PerformClick()
+                 End Sub
+        Ridit(Sub() Core.NETCore.Warehouse.Vydejka.GetNew.Open(ID))
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM DOKLADY_Prijemky WHERE ID=@ID AND IDCustomerConfirmation=2 AND IDCustomerConfirmationNotes=N'Chybí jeden kus' AND IDCustomerConfirmationSolving=N'Doposláno' AND IDCustomerConfirmationDate IS NOT NULL", ID)))
+        Assert.Empty(Zpravy)
     End Sub
 End Class
