@@ -1,8 +1,6 @@
 -- 008 (stock cards, dispatch preparation): columns that the dispatch preparation (EXPEDICE) reads.
 ALTER TABLE OBJEDNAVKY ADD Datum_Expedice datetime NULL
 GO
-ALTER TABLE OBJEDNAVKY_Polozky ADD ID_Objednavka_Dodavatele int NULL, ID_MJednotka int NULL
-GO
 
 -- The stock-card list (SKLAD_PODKARTY): last receipt and issue dates and the card's indicator.
 ALTER TABLE SKLAD_Karty ADD LastInDate datetime NULL, LastOutDate datetime NULL, Ukazatel1 float NULL

@@ -931,6 +931,8 @@ Public Class IFormMainBar
         Year = LastYear
         ' Jmeno z uvodni stranky 020 (frmWelcome): rozsah zadany rucne.
         ManualSet = 0
+        ' Editor vydejky (052): rocni rozsah, jako posledni rok.
+        Roky = LastYear
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -85,4 +85,6 @@ Public Enum SearchOptions
     Parametry = StartWith
     ' Uvodni stranka 020 (frmWelcome): hledani v popisu, kdekoli v textu.
     Description = Contains
+    ' Editor vydejky (052): vychozi hledani, StartWith.
+    NazevProjektu = StartWith
 End Enum

@@ -78,7 +78,9 @@ Public Class ExchangeRates
             ' Nakup (prijate faktury), jak ho jmenuji EDI automat a import EDI (023).
         NakupFaktur = BuyInvoice
         Nakupni = BuyInvoice
-End Enum
+        ' Kurz prodeje odberateli vydejky (052 frmZmenaKurzuVydejka).
+        IntenalKurzHds = SellInvoice
+    End Enum
 
     ''' <summary>
     ''' Result of GetExchnageRateCNB. Koeficient is the reciprocal of Kurz.

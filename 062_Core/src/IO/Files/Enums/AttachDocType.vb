@@ -58,5 +58,8 @@ Public Enum AttachDocType
     IO_Suppliers = 30
     ''' <summary>Prilohy vydaneho dokladu v seznamu vydanych dokladu (052), tytez jako v jeho editoru.</summary>
     VydejkaDoDoklady = Dokument
+    ''' <summary>Prilohy a poznamky vydejky (052 Vydejka).</summary>
+    Vydejka = 60
+    _07Vydejka = Vydejka
 End Enum
 End Namespace

@@ -11,5 +11,7 @@ Public Enum TypVazbyDeniku
     InterniDoklad = FinancniCeny
     ''' <summary>Skladova prijemka (DOKLADY_Prijemky.ID).</summary>
     Prijemka = 90
+    ''' <summary>Vydejka (DOKLADY_Prijemky.ID), jejiz denik ukazuje editor vydejky (052).</summary>
+    Vydejka = Prijemka
 End Enum
 End Namespace
