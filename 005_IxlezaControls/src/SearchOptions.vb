@@ -77,4 +77,6 @@ Public Enum SearchOptions
     Name = StartWith
     ' Hledani v celem textu (cast Ceny, 043).
     Everywhere = Contains
+    ' 022's import of groups: the stored value contains the entered value anywhere.
+    Anywhere = Contains
 End Enum

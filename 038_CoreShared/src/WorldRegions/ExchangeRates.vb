@@ -73,6 +73,8 @@ Public Class ExchangeRates
         Buy = BuyPriceCalculation
         ' Kurz podle nastaveni vztahu men (cast Ceny, 043).
         FromSettingsCurrencyRelation = BuyPriceCalculation
+        ' 022's import of groups: the rate of a supplier's purchase prices for new product cards.
+        MarketingProduct_Create_import = BuyPriceCalculation
     End Enum
 
     ''' <summary>

@@ -21,6 +21,11 @@ Public Class DataExporter
         ''' <summary>Polozky dokladu jako XML (priloha e-mailu s PDF dokladu).</summary>
         XML_PDF1 = 9
         XML = 9
+        ''' <summary>Nazvy formatu, jak je nabizi nastaveni exportu importu skupin (022).</summary>
+        XLS2003 = Excel2003
+        XLS2007 = Excel2007
+        CSV_SC = CSV_delimiter_semicolon
+        CSV_T = CSV_delimiter_tab
     End Enum
 
     ''' <summary>

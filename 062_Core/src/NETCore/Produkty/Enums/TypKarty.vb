@@ -9,5 +9,6 @@ Public Enum TypKarty
     Vyrobci_skupiny = 7
     ''' <summary>Karta zbozi (produkt).</summary>
     Zbozi = Produkt
+    OstatniKarty = 2
 End Enum
 End Namespace
