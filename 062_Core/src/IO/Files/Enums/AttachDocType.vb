@@ -56,5 +56,9 @@ Public Enum AttachDocType
     P_Prijmout = Dokument
     ''' <summary>Objednavka u dodavatele (053).</summary>
     IO_Suppliers = 30
+    ''' <summary>Obrazky a dokumenty karty produktu (SKLAD_Produkty), dokumenty skupiny, typy sluzeb (022).</summary>
+    Produkt = 13
+    Skupina = 14
+    Typy_Sluzeb = 15
 End Enum
 End Namespace
