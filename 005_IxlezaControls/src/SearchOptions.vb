@@ -79,4 +79,6 @@ Public Enum SearchOptions
     Everywhere = Contains
     ' 022's import of groups: the stored value contains the entered value anywhere.
     Anywhere = Contains
+    ' Rucni fakturace vydejek (052): hledani v celem textu.
+    Conatining = Contains
 End Enum
