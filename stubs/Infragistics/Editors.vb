@@ -92,6 +92,16 @@ Namespace Infragistics.Win.UltraWinEditors
                 End Try
             End Set
         End Property
+        ''' <summary>A transparent colour, which the text box cannot show, leaves the control's own.</summary>
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If value.A < 255 Then Return
+                MyBase.BackColor = value
+            End Set
+        End Property
         Private ReadOnly _app As AppearanceHolder
         Public Event ValueChanged As EventHandler
         Public Event EditorButtonClick As EditorButtonEventHandler

@@ -47,6 +47,22 @@ Public Class UI
         Naplnit(Cbo, "SELECT ID, Nazev FROM GLOBAL_PriceAreas ORDER BY Nazev", IDSelected)
     End Sub
 
+    ''' <summary>ID vsech cenovych oblasti, napred -1 (zakladni cenik).</summary>
+    Public Shared Function GetAreaList() As Collection
+        Dim c As New Collection
+        c.Add(-1)
+        Dim cm As New SqlCommand("SELECT ID FROM GLOBAL_PriceAreas ORDER BY ID", Database.Connection)
+        Dim rd As SqlDataReader = cm.ExecuteReader
+        Try
+            While rd.Read
+                c.Add(CInt(rd(0)))
+            End While
+        Finally
+            Database.Close(rd, cm)
+        End Try
+        Return c
+    End Function
+
     Public Shared Function List(ByVal IDSelected As Integer) As Integer
         Return Vyber(Ixleza.Controls.TSaver.TranslateObject("Cenové oblasti"), "SELECT ID, Nazev FROM GLOBAL_PriceAreas ORDER BY Nazev", IDSelected)
     End Function
