@@ -924,6 +924,7 @@ Public Class IFormMainBar
         ' 008's import designers: no preset range.
         Normal = 0
         StartCurrentMonth = CurrentMonth
+        Mount = Month
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

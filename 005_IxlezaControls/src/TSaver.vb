@@ -584,4 +584,8 @@ Public Class TSaver
         ' CreateElement throw.
         Return String.Join(Nothing, System.Text.RegularExpressions.Regex.Split(k, "[^\d,0-9,A-Z,a-z,_,.]"))
     End Function
+    ''' <summary>Preklad vlastnosti PropertyName ovladaciho prvku s vychozi hodnotou typu T (text).</summary>
+    Public Shared Function LoadObject(Of T)(ByRef Control As Control, PropertyName As String, DefaultText As T) As T
+        Return CType(CObj(LoadObject(Control, PropertyName, CStr(CObj(DefaultText)))), T)
+    End Function
 End Class

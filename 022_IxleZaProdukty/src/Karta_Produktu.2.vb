@@ -45,7 +45,7 @@ Partial Public Class Karta_Produktu
                 ' see DBNull. An empty value then reads as "" or 0.
                 lblKodProduktu.Text = Trim(Dr1("Kod_Zbozi") & "")
 
-                Ciselniky.Ciselnik.FillList(ciselniky.enums_Ciselniky.Material, Me.CboMaterialObal, 1, Val(Dr1("DINFO_ID_MaterialObalu") & ""), True, "<---<není>--->")
+                NETCore.Ciselniky.Ciselnik.FillList(CoreOld.enums_Ciselniky.Material, Me.CboMaterialObal, 1, Val(Dr1("DINFO_ID_MaterialObalu") & ""), True, "<---<není>--->")
                 nm_VahaObal.Value = Core.NETCore.Database.cSysnum(Dr1("DINFO_VahaObalu") & "")
 
                 txtKatalog.Text = Trim(Dr1("Katalog_Nazev") & "")
@@ -54,7 +54,7 @@ Partial Public Class Karta_Produktu
                 TxtPopis.Text = Trim(Dr1("Popis") & "")
                 txtPopisTiskCenovky.Text = Trim(Dr1("Poznamka_Tisk_Cenovka") & "")
                 CtlBarCode1.BarCode = Trim(Dr1("CarovyKod") & "")
-                Printing.UI.GetList_AvailableDocs(Ixleza.ENums.enums_SystemTableType.SKLAD_PRODUKTY, cboIDReport, Val(Dr1("ID_Label") & ""), True, True)
+                Printing.UI.GetList_AvailableDocs(CoreOld.enums_SystemTableType.SKLAD_PRODUKTY, cboIDReport, Val(Dr1("ID_Label") & ""), True, True)
 
                 ' Only a stored 1 checks the box. Empty, 0 or any other number leaves it
                 ' unchecked.

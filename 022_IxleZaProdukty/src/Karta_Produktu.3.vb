@@ -3,6 +3,7 @@ Imports Ixleza.GeneralEvents.clsKey
 Imports Core
 Imports Core.NETCore
 Imports Core.NETCore.UI
+Imports Core.NETCore.Database
 Imports Core.NETCore.UserInterface
 
 Partial Public Class Karta_Produktu
@@ -254,7 +255,7 @@ Partial Public Class Karta_Produktu
             Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(851), MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         Else
-            Dim frm As New FrmArchivaceProdukt(iID)
+            Dim frm As New FrmArchivace(iID)
             ' Any result other than None reloads the card, because archiving may have changed the
             ' record.
             If frm.ShowDialog <> DialogResult.None Then
@@ -297,7 +298,7 @@ Partial Public Class Karta_Produktu
     End Sub
 
     Private Sub btnManageSupplier_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnManageSupplier.Click
-        Partneri.Partner.GetNew.ShowSetting_Supplier(iIDDodavatel)
+        NETCore.Partneri.Partner.GetNew.ShowSetting_Supplier(iIDDodavatel)
         ' The price section is reloaded after the supplier dialog so it shows whatever was changed
         ' there.
         Synaptic_Produkty_Ceny1.NacistNC()

@@ -30,8 +30,8 @@ Partial Public Class Karta_Produktu
         ' Group and supplier are looked up from the stored product, so this constructor only fits
         ' a product that already exists. The lookups run after InitializeComponent and before
         ' Nacist.
-        Me.iIDSkupina = NETCore.Produkty.Produkt.IDSkupina(ID)
-        Me.iIDDodavatel = NETCore.Produkty.Produkt.IDDodavatel(ID)
+        Me.iIDSkupina = Core.NETCore.Produkty.Produkt.IDSkupina(ID)
+        Me.iIDDodavatel = Core.NETCore.Produkty.Produkt.IDDodavatel(ID)
         ' Opening by ID alone always edits an existing product and never starts in add-new mode.
         Me.AddNewMode = False
         Me.Nacist()

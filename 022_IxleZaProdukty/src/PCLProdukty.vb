@@ -45,7 +45,7 @@ Public Class PCLProdukty
             End If
             If Open Then
                 Dim K As New Karta_Produktu(NewID, IDSkupina, IDDodavatel, True)
-                If Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
+                If Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
                     MainForm.GetNew.AddForm(K)
                 Else
                     If Form.ActiveForm IsNot Nothing Then
@@ -85,7 +85,7 @@ Public Class PCLProdukty
         System.Windows.Forms.Application.DoEvents()
         Try
             Dim K As New Karta_Produktu(ID)
-            If Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
+            If Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
                 MainForm.GetNew.AddForm(K)
             Else
                 If Form.ActiveForm IsNot Nothing Then

@@ -20,7 +20,7 @@ Public Class PCLUI
                 Return -1
             End If
         Catch ex As Exception
-            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
             Return -1
         Finally
             f.Dispose()

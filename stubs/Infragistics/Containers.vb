@@ -114,7 +114,7 @@ End Namespace
 
 Namespace Infragistics.Win.Misc
     Public Enum SplitButtonDisplayStyle
-        [Default] = 0 : DropDownButtonOnly : DropDownButtonAndSplit : SplitButton : Normal : DropDownOnly
+        [Default] = 0 : DropDownButtonOnly : DropDownButtonAndSplit : SplitButton : Normal : DropDownOnly : DropDownButtonAttached
     End Enum
 End Namespace
 

@@ -43,6 +43,7 @@ Public Class ExchangeRates
         ProductPrice = SellPriceCalculation
         Concurence_fromCurrency_ToForMat = ConcurencyPriceCalculation
         Default_AutoMLOKdePrvnimZnakuJeHlavniMena = _base
+        GlobalniMena = _base
         ' Kurz prodeje a ucetni kurz, jak je bere zmena kurzu vydaneho dokladu (052 frmZmenaKurzu).
         Money = SellInvoice
         Accounting = SellInvoiceVAT

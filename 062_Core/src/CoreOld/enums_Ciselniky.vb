@@ -7,6 +7,14 @@ Partial Public Class CoreOld
         SmlouvyPozice = 48002
         ''' <summary>Meny (19), jak je plni 023.</summary>
         Měna = 19
+        ''' <summary>Materialy obalu (022, SKLAD_Produkty.DINFO_ID_MaterialObalu).</summary>
+        Material = 22001
+    End Enum
+
+    ''' <summary>Tiskove skupiny tabulek systemu (PRINT_Report.ID_Skupina), podle tabulky zaznamu.</summary>
+    Public Enum enums_SystemTableType
+        ''' <summary>Stitky produktu (022, SKLAD_Produkty.ID_Label).</summary>
+        SKLAD_PRODUKTY = 81
     End Enum
 
     ''' <summary>Sloupce polozky ciselniku men (19): Val_2 kod meny.</summary>

@@ -19,24 +19,36 @@ Public Class Produkt
     End Property
 
     ''' <summary>True, kdyz se u produktu evidují seriova cisla (SKLAD_Produkty.EvidovatSerioveCisla=1).</summary>
-    Public Shared Function EvidovatSerioveCisla(ByVal IDProdukt As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT count(*) FROM SKLAD_Produkty WHERE ID=@ID AND isnull(EvidovatSerioveCisla,0)=1", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDProdukt)
-            Return CInt(cm.ExecuteScalar) > 0
-        Finally
-            Database.Close(cm)
-        End Try
-    End Function
+    Public Shared Property EvidovatSerioveCisla(ByVal IDProdukt As Integer) As Boolean
+        Get
+            Dim cm As New SqlCommand("SELECT count(*) FROM SKLAD_Produkty WHERE ID=@ID AND isnull(EvidovatSerioveCisla,0)=1", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", IDProdukt)
+                Return CInt(cm.ExecuteScalar) > 0
+            Finally
+                Database.Close(cm)
+            End Try
+        End Get
+        Set(value As Boolean)
+            Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET EvidovatSerioveCisla=@E WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@E", If(value, 1, 0))
+                cm.Parameters.AddWithValue("@ID", IDProdukt)
+                cm.ExecuteNonQuery()
+            Finally
+                Database.Close(cm)
+            End Try
+        End Set
+    End Property
 
-    Private Shared iInterface As IxlezaInterface_Produkty = Nothing
+    Private Shared iInterface As IxlezaInterface_Produkt = Nothing
 
     ''' <summary>Rozhrani produktu, ktere pri startu preda MapClasses.</summary>
-    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Produkty)
+    Public Shared Sub SetNew(ByVal Value As IxlezaInterface_Produkt)
         iInterface = Value
     End Sub
 
-    Public Shared ReadOnly Property GetNew As IxlezaInterface_Produkty
+    Public Shared ReadOnly Property GetNew As IxlezaInterface_Produkt
         Get
             Return iInterface
         End Get

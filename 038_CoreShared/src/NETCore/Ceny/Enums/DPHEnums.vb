@@ -30,6 +30,11 @@ Public Enum TypSlevy
     ' Marze v procentech nebo v castce, jak je uklada cast Ceny (043).
     Procenta = 0
     Kc = 1
+    ' Karta produktu (022): sleva z pultove ceny (marze) nebo podil firmy na marzi.
+    MARZE = _Standardni
+    PODIL_MARZE = _PomerMOCMarze
+    SlevaProdej = _Standardni
+    SlevaKupni = _PomerMOCMarze
 End Enum
 
 Public Enum PriceLevelOption

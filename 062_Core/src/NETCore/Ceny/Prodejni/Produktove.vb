@@ -58,14 +58,20 @@ Public Class Produktove
     End Sub
 
     ''' <summary>Pultova cena produktu v cenove oblasti IDArea (-1 zakladni).</summary>
-    Public Shared WriteOnly Property PultovaCena(ByVal IDProdukt As Integer, ByVal IDArea As Integer) As Double
+    Public Shared Property PultovaCena(ByVal IDProdukt As Integer, ByVal IDArea As Integer) As Double
+        Get
+            Return Hodnota(IDProdukt, 0, IDArea, "Cena_Prodejni")
+        End Get
         Set(value As Double)
             Nastavit(IDProdukt, 0, IDArea, value)
         End Set
     End Property
 
     ''' <summary>Prodejni cena produktu v cenove hladine IDHladina a oblasti IDArea.</summary>
-    Public Shared WriteOnly Property ProdejniCena(ByVal IDProdukt As Integer, ByVal IDHladina As Integer, ByVal IDArea As Integer) As Double
+    Public Shared Property ProdejniCena(ByVal IDProdukt As Integer, ByVal IDHladina As Integer, ByVal IDArea As Integer) As Double
+        Get
+            Return Hodnota(IDProdukt, IDHladina, IDArea, "Cena_Prodejni")
+        End Get
         Set(value As Double)
             Nastavit(IDProdukt, IDHladina, IDArea, value)
         End Set

@@ -61,6 +61,28 @@ Public Class Cenik
             Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>
+    ''' Zapise do ceniku dodavatele (SYSTEM_Kontakty_Cenik) polozku s kodem CiziKod a znackou: chybi-li,
+    ''' zalozi ji; existuje-li, s Prepsat ji prepise (nazev, prefix, cena, datum aktualizace).
+    ''' </summary>
+    Public Shared Sub Create(ByVal IDDodavatel As Integer, ByVal CiziKod As String, ByVal Znacka As String, ByVal Prefix As String, ByVal CiziNazev As String, ByVal Cena As Double, ByVal Prepsat As Boolean)
+        Dim cm As New SqlCommand("IF EXISTS (SELECT 1 FROM SYSTEM_Kontakty_Cenik WHERE ID_Kontakt=@D AND Cizi_Kod=@K AND isnull(Znacka,'')=@Z) " &
+                                 "BEGIN IF @P=1 UPDATE SYSTEM_Kontakty_Cenik SET Cizi_Nazev=@N, Prefix=@X, Cena=@C, Datum_Akt=getdate() WHERE ID_Kontakt=@D AND Cizi_Kod=@K AND isnull(Znacka,'')=@Z END " &
+                                 "ELSE INSERT INTO SYSTEM_Kontakty_Cenik (ID_Kontakt, Cizi_Kod, Cizi_Nazev, Znacka, Prefix, Cena, Datum, Datum_Akt) VALUES (@D, @K, @N, @Z, @X, @C, getdate(), getdate())", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@D", IDDodavatel)
+            cm.Parameters.AddWithValue("@K", CiziKod)
+            cm.Parameters.AddWithValue("@Z", Znacka)
+            cm.Parameters.AddWithValue("@X", Prefix)
+            cm.Parameters.AddWithValue("@N", CiziNazev)
+            cm.Parameters.AddWithValue("@C", Cena)
+            cm.Parameters.AddWithValue("@P", If(Prepsat, 1, 0))
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
 End Class
 
 Public Class CenikEP

@@ -1,0 +1,30 @@
+Imports System.Data.SqlClient
+
+Namespace Printing
+Partial Public Module Print
+    ''' <summary>
+    ''' Cenovka produktu IDProdukt: prvni tiskopis skupiny cenovek (Print_Enums.DefaultType.CenovkaProduktu)
+    ''' s vyberem ID produktu; bez tiskopisu se nic netiskne.
+    ''' </summary>
+    Public Sub PrintProduktCenovka(ByVal IDProdukt As Integer)
+        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM PRINT_Report WHERE ID_Skupina=@S ORDER BY SortIndex, ID", Global.Core.NETCore.Database.Connection)
+        cm.Parameters.AddWithValue("@S", CInt(Print_Enums.DefaultType.CenovkaProduktu))
+        Dim IDReport As Integer = CInt(Val(cm.ExecuteScalar & ""))
+        Global.Core.NETCore.Database.Close(cm)
+        If IDReport > 0 Then NahledTisk(IDReport, "{SKLAD_Produkty.ID}=" & IDProdukt, DocName:="Cenovka")
+    End Sub
+End Module
+
+Partial Module UI
+    ''' <summary>Nazev tiskopisu IDReport (PRINT_Report.Nazev); prazdny, kdyz neni.</summary>
+    Public Function GetTiskopisNazev(ByVal IDReport As Integer) As String
+        Dim cm As New SqlCommand("SELECT Nazev FROM PRINT_Report WHERE ID=@ID", Global.Core.NETCore.Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDReport)
+            Return Trim(cm.ExecuteScalar & "")
+        Finally
+            Global.Core.NETCore.Database.Close(cm)
+        End Try
+    End Function
+End Module
+End Namespace
