@@ -26,6 +26,15 @@ Public Class ProduktyTests
         Value("DELETE FROM SKLAD_Produkty_Nahrady WHERE ID_Produkt" & Nase & " OR ID_Nahrada" & Nase)
         Value("DELETE FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt" & Nase & " OR ID_Produkt_Vazany" & Nase)
         Value("DELETE FROM SKLAD_Produkty_Ceny WHERE ID_Produkt" & Nase)
+        ' Products of the test's groups (a product's code is its own ID) and the test's supplier.
+        Const Produkty = " IN (SELECT ID FROM SKLAD_Produkty WHERE ID_Parent" & Nase & ")"
+        Value("DELETE FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt" & Produkty)
+        Value("DELETE FROM SKLAD_Produkty_Ceny WHERE ID_Produkt" & Produkty)
+        Value("DELETE FROM SKLAD_Produkty WHERE ID_Parent" & Nase)
+        Const Dodavatel = " IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy='T022 Dodavatel')"
+        Value("DELETE FROM SYSTEM_Kontakty_Cenik WHERE ID_Kontakt" & Dodavatel)
+        Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt" & Dodavatel)
+        Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy='T022 Dodavatel'")
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022%'")
         For Each t In {"SKLAD_CIS_Nazvy", "SKLAD_CIS_Sortimenty", "SKLAD_CIS_ProduktoveSkupiny"}
             Value("DELETE FROM " & t & " WHERE Nazev LIKE 'T022%'")
@@ -225,4 +234,102 @@ Public Class ProduktyTests
         Assert.Equal("N2|T022A1|P1|T022 Sk", Karta("P.Kod_Zbozi='T022A' AND P.TecDoc_BrandName='TB022'"))
         Assert.Equal("New|T022B1|P2|T022 Sk", Karta("P.ID=" & B))
     End Sub
+#Region "Karta produktu"
+    ''' <summary>
+    ''' Runs Action and acts on each window it opens (modal or not), in turn, with the next of
+    ''' Kroky; fails unless every step found its window.
+    ''' </summary>
+    Private Shared Sub Okna(Action As Action, ParamArray Kroky() As Action(Of Form))
+        Dim Pred = Application.OpenForms.Cast(Of Form).ToList
+        Dim Hotove As New List(Of Form)
+        Dim Krok = Sub()
+                       If Hotove.Count >= Kroky.Length Then Return
+                       Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso Not Pred.Contains(f) AndAlso Not Hotove.Contains(f))
+                       If Dlg Is Nothing Then Return
+                       Hotove.Add(Dlg)
+                       Dim S = Kroky(Hotove.Count - 1)
+                       Dlg.BeginInvoke(New MethodInvoker(Sub() S(Dlg)))
+                   End Sub
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub() Krok()
+            Tick.Start()
+            Action()
+            ' A window left open (not modal) gets its step after Action returns.
+            Dim Konec = Now.AddSeconds(20)
+            While (Hotove.Count < Kroky.Length OrElse Hotove.Any(Function(f) f.Visible)) AndAlso Now < Konec
+                Application.DoEvents()
+            End While
+            Tick.Stop()
+        End Using
+        Assert.Equal(Kroky.Length, Hotove.Count)
+    End Sub
+
+    Private Shared Function Tlacitka(c As Control) As IEnumerable(Of ToolStripItem)
+        Dim Vse As New List(Of ToolStripItem)
+        For Each x As Control In c.Controls
+            If TypeOf x Is ToolStrip Then Vse.AddRange(DirectCast(x, ToolStrip).Items.Cast(Of ToolStripItem))
+            Vse.AddRange(Tlacitka(x))
+        Next
+        Return Vse
+    End Function
+
+    Private Shared Function Dodavatel() As Integer
+        Return CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, JeDodavatel, JeDodavatel_Zbozi, JeDodavatel_Zkratka) VALUES ('T022 Dodavatel', 0, 1, 1, 'T22'); SELECT SCOPE_IDENTITY()"))
+    End Function
+
+    Private Shared Sub Nastavit(F As Control, Nazev As String, Hodnota As Object)
+        Dim c = Find(Of Control)(F, Nazev)
+        If TypeOf c Is Infragistics.Win.UltraWinEditors.UltraNumericEditor Then DirectCast(c, Infragistics.Win.UltraWinEditors.UltraNumericEditor).Value = Hodnota Else c.Text = CStr(Hodnota)
+    End Sub
+
+    ''' <summary>
+    ''' SKLAD_SEZNAM_PODCISEL: a new product of a group and supplier (Produkt.GetNew.Add, as the
+    ''' group card's product list makes it) gets its supplier code, name and price in frmAddProdukt,
+    ''' its card opens and is saved; the list finds it, its card reopens from the list and its
+    ''' purchase price, bar code and a linked product are changed and saved.
+    ''' </summary>
+    <Fact>
+    Public Sub SkladSeznamPodcisel_NewProductMadeFoundReopenedAndEdited()
+        Core.NETCore.Produkty.Produkt.SetNew(IxleZa.Produkty.PCLProdukty.GetNew)
+        Dim G = Skupina("T022G", 0), V = Skupina("T022V", 0), D = Dodavatel()
+        Value("UPDATE SKLAD_Produkty SET ID_Level=1 WHERE ID IN (" & G & ", " & V & ")")
+        Dim ID As Integer
+        Okna(Sub() ID = Core.NETCore.Produkty.Produkt.GetNew.Add(G, D, True),
+             Sub(F)
+                 Nastavit(F, "TxtCiziKod", "T022OBJ")
+                 Nastavit(F, "TxtCiziNazev", "T022 Produkt")
+                 Nastavit(F, "nmCenaZakladni", 120.0)
+                 Find(Of Button)(F, "BtnOK").PerformClick()
+             End Sub,
+             Sub(K) Find(Of Button)(K, "BtnOK").PerformClick())
+        Assert.True(ID > 0)
+        Assert.Equal(G & "|" & D & "|120", CStr(Value("SELECT CAST(ID_Parent AS varchar) + '|' + CAST(ID_Dodavatel AS varchar) + '|' + CAST(CAST(Cena_Nakupni AS int) AS varchar) FROM SKLAD_Produkty WHERE ID=" & ID)))
+        Assert.Equal("T022 Produkt", CStr(Value("SELECT Cizi_Nazev FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt=" & D & " AND Cizi_Kod='T022OBJ'")))
+        Using F As New IxleZa.Produkty.frmList_Produkty
+            F.Show()
+            Dim Grd = Find(Of Core.IxleZaGrid)(F, "Grd")
+            Find(Of TextBox)(F, "txtHledat").Text = CStr(ID)
+            Find(Of Button)(F, "btnHledat").PerformClick()
+            Dim Radek = Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = ID)
+            Assert.Equal("T022G", CStr(Radek.Cells("Skupina").Value))
+            Radek.Activate()
+            Radek.Selected = True
+            Okna(Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Grd, {EventArgs.Empty}),
+                 Sub(K)
+                     Nastavit(K, "nmPevnyNakup", 150.0)
+                     Find(Of Core.NETCore.Hardware.GUI.ctlBarCode)(K, "CtlBarCode1").BarCode = "8590000022001"
+                     Okna(Sub() Tlacitka(Find(Of Control)(K, "CtlVazaneProdukty1")).First(Function(i) i.Text = "Přidat zboží").PerformClick(),
+                          Sub(A)
+                              Find(Of Core.ctlProductGroup)(A, "CtlProductGroup1").IDSkupina = V
+                              Nastavit(A, "nm_Cena", 10.0)
+                              Find(Of Button)(A, "BtnOK").PerformClick()
+                          End Sub)
+                     Find(Of Button)(K, "BtnOK").PerformClick()
+                 End Sub)
+        End Using
+        Assert.Equal(150.0, CDbl(Value("SELECT Cena_Nakupni FROM SKLAD_Produkty WHERE ID=" & ID)))
+        Assert.Equal("8590000022001", CStr(Value("SELECT CarovyKod FROM SKLAD_Produkty WHERE ID=" & ID)))
+        Assert.Equal(V, CInt(Value("SELECT ID_Produkt_Vazany FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt=" & ID)))
+    End Sub
+#End Region
 End Class
