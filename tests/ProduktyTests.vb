@@ -331,5 +331,25 @@ Public Class ProduktyTests
         Assert.Equal("8590000022001", CStr(Value("SELECT CarovyKod FROM SKLAD_Produkty WHERE ID=" & ID)))
         Assert.Equal(V, CInt(Value("SELECT ID_Produkt_Vazany FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt=" & ID)))
     End Sub
+    ''' <summary>
+    ''' A new product whose card is cancelled is removed again; a group and supplier pair holds one
+    ''' product only, so a second one for the pair is refused with a message.
+    ''' </summary>
+    <Fact>
+    Public Sub NovyProdukt_CancelledCardRemovesItAndSecondOfPairRefused()
+        Core.NETCore.Produkty.Produkt.SetNew(IxleZa.Produkty.PCLProdukty.GetNew)
+        Dim G = Skupina("T022G", 0), D = Dodavatel()
+        Value("UPDATE SKLAD_Produkty SET ID_Level=1 WHERE ID=" & G)
+        Dim Pocet = Function() CInt(Value("SELECT count(*) FROM SKLAD_Produkty WHERE ID_Parent=" & G))
+        Dim OK As Action(Of Form) = Sub(F) Find(Of Button)(F, "BtnOK").PerformClick()
+        Okna(Sub() Core.NETCore.Produkty.Produkt.GetNew.Add(G, D, True), OK, Sub(K) Find(Of Button)(K, "BtnStorno").PerformClick())
+        Assert.Equal(0, Pocet())
+        Okna(Sub() Core.NETCore.Produkty.Produkt.GetNew.Add(G, D, True), OK, OK)
+        Assert.Equal(1, Pocet())
+        Dim ID As Integer
+        Okna(Sub() ID = Core.NETCore.Produkty.Produkt.GetNew.Add(G, D, True), Sub(M) M.DialogResult = DialogResult.OK)
+        Assert.Equal(-1, ID)
+        Assert.Equal(1, Pocet())
+    End Sub
 #End Region
 End Class
