@@ -8,7 +8,8 @@ Imports Core.Login.Enums
 ''' import of the warehouse structure (ImportStrukturaSkladu), the product list by the warehouse
 ''' structure (SKLAD_SEZNAM_PODCISEL) and its tree's cut and paste, the group list
 ''' (SKLAD_SEZNAM_CISEL) and the imports of groups (ImportSkupinProduktu, ImportSkupiny), of
-''' replacements (ImportNahrad) and of linked surcharges (ImportVazanychKaret).
+''' replacements (ImportNahrad) and of linked surcharges (ImportVazanychKaret); the product card
+''' (Karta_Produktu) that the list opens, with a new product made through PCLProdukty.
 ''' </summary>
 <Collection("Start")>
 Public Class ProduktyTests
@@ -19,6 +20,8 @@ Public Class ProduktyTests
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        ' The product cards' holder, as the program's MapClasses sets it.
+        Core.NETCore.Produkty.Produkt.SetNew(IxleZa.Produkty.PCLProdukty.GetNew)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -34,6 +37,8 @@ Public Class ProduktyTests
         Const Dodavatel = " IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy='T022 Dodavatel')"
         Value("DELETE FROM SYSTEM_Kontakty_Cenik WHERE ID_Kontakt" & Dodavatel)
         Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt" & Dodavatel)
+        Value("DELETE FROM SYSTEM_Kontakty_Ceny_Marze WHERE ID_Kontakt" & Dodavatel)
+        Value("DELETE FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt" & Dodavatel)
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy='T022 Dodavatel'")
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022%'")
         For Each t In {"SKLAD_CIS_Nazvy", "SKLAD_CIS_Sortimenty", "SKLAD_CIS_ProduktoveSkupiny"}
@@ -267,10 +272,14 @@ Public Class ProduktyTests
     Private Shared Function Tlacitka(c As Control) As IEnumerable(Of ToolStripItem)
         Dim Vse As New List(Of ToolStripItem)
         For Each x As Control In c.Controls
-            If TypeOf x Is ToolStrip Then Vse.AddRange(DirectCast(x, ToolStrip).Items.Cast(Of ToolStripItem))
+            If TypeOf x Is ToolStrip Then Vse.AddRange(Polozky(DirectCast(x, ToolStrip).Items))
             Vse.AddRange(Tlacitka(x))
         Next
         Return Vse
+    End Function
+
+    Private Shared Function Polozky(Items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return Items.Cast(Of ToolStripItem).SelectMany(Function(i) If(TypeOf i Is ToolStripDropDownItem, {i}.Concat(Polozky(DirectCast(i, ToolStripDropDownItem).DropDownItems)), {i}))
     End Function
 
     Private Shared Function Dodavatel() As Integer
@@ -290,7 +299,6 @@ Public Class ProduktyTests
     ''' </summary>
     <Fact>
     Public Sub SkladSeznamPodcisel_NewProductMadeFoundReopenedAndEdited()
-        Core.NETCore.Produkty.Produkt.SetNew(IxleZa.Produkty.PCLProdukty.GetNew)
         Dim G = Skupina("T022G", 0), V = Skupina("T022V", 0), D = Dodavatel()
         Value("UPDATE SKLAD_Produkty SET ID_Level=1 WHERE ID IN (" & G & ", " & V & ")")
         Dim ID As Integer
@@ -337,7 +345,6 @@ Public Class ProduktyTests
     ''' </summary>
     <Fact>
     Public Sub NovyProdukt_CancelledCardRemovesItAndSecondOfPairRefused()
-        Core.NETCore.Produkty.Produkt.SetNew(IxleZa.Produkty.PCLProdukty.GetNew)
         Dim G = Skupina("T022G", 0), D = Dodavatel()
         Value("UPDATE SKLAD_Produkty SET ID_Level=1 WHERE ID=" & G)
         Dim Pocet = Function() CInt(Value("SELECT count(*) FROM SKLAD_Produkty WHERE ID_Parent=" & G))
@@ -350,6 +357,26 @@ Public Class ProduktyTests
         Okna(Sub() ID = Core.NETCore.Produkty.Produkt.GetNew.Add(G, D, True), Sub(M) M.DialogResult = DialogResult.OK)
         Assert.Equal(-1, ID)
         Assert.Equal(1, Pocet())
+    End Sub
+    ''' <summary>
+    ''' The card's price tool proposes the counter price from the purchase price and the supplier's
+    ''' margin, and each level's price from it less the supplier's discount for the level.
+    ''' </summary>
+    <Fact>
+    Public Sub KartaProduktu_PricesProposedFromPurchasePriceMarginAndDiscount()
+        Dim G = Skupina("T022G", 0), D = Dodavatel()
+        Value("UPDATE SKLAD_Produkty SET ID_Level=1 WHERE ID=" & G)
+        Dim ID = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent, ID_Level, ID_Dodavatel, Cena_Nakupni) VALUES ('T022P', " & G & ", 2, " & D & ", 100); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, ID_Area, Marze_Procenta) VALUES (" & D & ", -1, -1, -1, 50)")
+        Value("INSERT INTO SYSTEM_Kontakty_Ceny (ID_Kontakt, ID_Hladina, ID_Skupina, ID_Skupina_Typ, ID_Area, Rabat_Procenta) VALUES (" & D & ", 1, -1, -1, -1, 10)")
+        Okna(Sub() Core.NETCore.Produkty.Produkt.GetNew.Open(ID),
+             Sub(K)
+                 Tlacitka(Find(Of Control)(K, "Synaptic_Produkty_Ceny1")).First(Function(i) i.Text = "Navrhnout pultovou cenu").PerformClick()
+                 Find(Of Button)(K, "BtnOK").PerformClick()
+             End Sub)
+        Dim Cena = Function(Hladina As Integer) CDbl(Value("SELECT Cena_Prodejni FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=" & ID & " AND ID_Hladina=" & Hladina & " AND isnull(ID_Area,-1)=-1"))
+        Assert.Equal(150.0, Cena(0))
+        Assert.Equal(135.0, Cena(1))
     End Sub
 #End Region
 End Class
