@@ -933,6 +933,7 @@ Public Class IFormMainBar
         ManualSet = 0
         ' Editor vydejky (052): rocni rozsah, jako posledni rok.
         Roky = LastYear
+        Mount = Month
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

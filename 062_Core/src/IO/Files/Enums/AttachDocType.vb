@@ -61,5 +61,9 @@ Public Enum AttachDocType
     ''' <summary>Prilohy a poznamky vydejky (052 Vydejka).</summary>
     Vydejka = 60
     _07Vydejka = Vydejka
+    ''' <summary>Obrazky a dokumenty karty produktu (SKLAD_Produkty), dokumenty skupiny, typy sluzeb (022).</summary>
+    Produkt = 13
+    Skupina = 14
+    Typy_Sluzeb = 15
 End Enum
 End Namespace
