@@ -15,9 +15,6 @@ CREATE TABLE SYSTEM_Kontakty_Refakturace (
 )
 GO
 
--- The rate of an issued delivery note in a foreign currency (Vydejka.Kurz).
-ALTER TABLE DOKLADY_Prijemky ADD Kurz float NULL
-GO
 
 -- Received delivery notes paired with a received invoice (EDIAutomater.ConnectDeliveryNoteItemToInvoice).
 CREATE TABLE DOKLADY_VAZBY_DodaciListy (
