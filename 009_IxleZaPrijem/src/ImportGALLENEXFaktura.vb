@@ -6,7 +6,7 @@ Public Class ImportGALLENEXFaktura
         Public Property IdFaktury As String
         Public Property CisloFaktury As String
         Public Property CenaCelkem As String
-        Public Property Datum As DateTime
+        Public Property Datum As Date
         Public Property Exist As Boolean
         Public Property Items As ArrayList
 

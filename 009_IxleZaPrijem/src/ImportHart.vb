@@ -538,7 +538,7 @@ Public Class ImportHart
         Private _IdFaktury As String
         Private _CisloFaktury As String
         Private _CenaCelkem As String
-        Private _Datum As DateTime
+        Private _Datum As Date
         Private _Exist As Boolean
         Private _Items As System.Collections.ArrayList
 
@@ -570,11 +570,11 @@ Public Class ImportHart
             End Set
         End Property
 
-        Public Property Datum() As DateTime
+        Public Property Datum() As Date
             Get
                 Return _Datum
             End Get
-            Set(ByVal value As DateTime)
+            Set(ByVal value As Date)
                 _Datum = value
             End Set
         End Property

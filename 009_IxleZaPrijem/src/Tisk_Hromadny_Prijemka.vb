@@ -48,9 +48,9 @@ Public Class Tisk_Hromadny_Prijemka
         For Each zaznam As String In FakturyCol
             ' The row key is the ID after a round trip through CInt, and setTlacitka looks rows up
             ' by this key. An ID that is not numeric throws here.
-            Dim item As Infragistics.Win.UltraWinListView.UltraListViewItem = Me.lvFaktury.Items.Add(CStr(CInt(zaznam)), Doklady.Prijate.Doklad.CisloDokladu(CInt(zaznam)))
-            item.SubItems(1).Value = Doklady.Prijate.Doklad.CisloInterni(CInt(zaznam))
-            item.SubItems(2).Value = Partneri.Partner.Nazev(Doklady.Prijate.Doklad.IDDodavatel(CInt(zaznam)))
+            Dim item As Infragistics.Win.UltraWinListView.UltraListViewItem = Me.lvFaktury.Items.Add(CStr(CInt(zaznam)), NETCore.Doklady.Prijate.Doklad.CisloDokladu(CInt(zaznam)))
+            item.SubItems(1).Value = NETCore.Doklady.Prijate.Doklad.CisloInterni(CInt(zaznam))
+            item.SubItems(2).Value = NETCore.Partneri.Partner.Nazev(NETCore.Doklady.Prijate.Doklad.IDDodavatel(CInt(zaznam)))
             item.SubItems(0).Value = "Pripraven"
         Next
         setTlacitka("", StavTisku.PoNacteni)
@@ -80,9 +80,9 @@ Public Class Tisk_Hromadny_Prijemka
             Case TypID.Faktura
                 ' The lookup replaces the collection, so the Clear above matters only for the
                 ' Prijemka case.
-                PrijemkyCol = Doklady.Prijate.Doklad.GetListPrijemky(e.SelectedItems.Last.Key)
+                PrijemkyCol = NETCore.Doklady.Prijate.Doklad.GetListPrijemky(e.SelectedItems.Last.Key)
             Case TypID.DodaciList
-                PrijemkyCol = Doklady.Prijate.DodaciList.GetListPrijemky(e.SelectedItems.Last.Key)
+                PrijemkyCol = NETCore.Doklady.Prijate.DodaciList.GetListPrijemky(e.SelectedItems.Last.Key)
 
         End Select
 
@@ -135,9 +135,9 @@ Public Class Tisk_Hromadny_Prijemka
                 Case TypID.Prijemka
                     PrijemkyCol.Add(Me.ID)
                 Case TypID.Faktura
-                    PrijemkyCol = Doklady.Prijate.Doklad.GetListPrijemky(ID)
+                    PrijemkyCol = NETCore.Doklady.Prijate.Doklad.GetListPrijemky(ID)
                 Case TypID.DodaciList
-                    PrijemkyCol = Doklady.Prijate.DodaciList.GetListPrijemky(ID)
+                    PrijemkyCol = NETCore.Doklady.Prijate.DodaciList.GetListPrijemky(ID)
 
             End Select
 

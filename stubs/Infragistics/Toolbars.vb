@@ -989,6 +989,8 @@ Namespace Infragistics.Win.UltraWinToolbars
         End Function
         ''' <summary>The back/forward toolbar; its tools are kept, no strip shows it here.</summary>
         Public ReadOnly Property NavigationToolbar As New NavigationToolbar
+        ''' <summary>Navrhova volba seznamu prijatych dokladu (009); panely zustavaji videt.</summary>
+        Public Property HideToolbars As Boolean
     End Class
 
     ''' <summary>The edge of a container where the manager's toolbars of one docked position are shown.</summary>

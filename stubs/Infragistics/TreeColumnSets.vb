@@ -83,5 +83,9 @@ Namespace Infragistics.Win.UltraWinListView
         Public Function First() As UltraListViewItem
             Return Me(0)
         End Function
+        ''' <summary>The last selected item.</summary>
+        Public Function Last() As UltraListViewItem
+            Return Selected().Last
+        End Function
     End Class
 End Namespace

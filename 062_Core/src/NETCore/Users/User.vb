@@ -264,6 +264,9 @@ Public Class User
         Nakup = 19
         ''' <summary>Objednavky u dodavatelu (053).</summary>
         Objednavky = 17
+        ''' <summary>Prijate doklady a prijate dodaci listy (009).</summary>
+        DokladyPrijate = 90
+        DodaciList = 91
     End Enum
 
     ''' <summary>Co role v sekci dovoluje (UZIVATELE_Role_Sekce.ID_Volba).</summary>
@@ -418,6 +421,19 @@ Public Class User
         VlastníNadřízenéSložkyPříslušnéBuněčnéInformace = VlastniStrediskoAPripojene
         PřirazenéKontaktní = VlastniStrediskoUzivatele
         JejichNadřízeneŽivnostníkyBuňkyInformace = VlastniStrediskoUzivateleAPripojene
+        ' Tytez volby, jak je jmenuje seznam prijatych dokladu (009 Seznam_Doklady).
+        AllOwnUserID = VlastniKontakty
+        OwnALL = VlastniStredisko
+        OwnALLpripojene = VlastniStrediskoAPripojene
+        AllOwnstredisko = VlastniStrediskoUzivatele
+        AllPripojenestrediska = VlastniStrediskoUzivateleAPripojene
+        ' Tytez volby, jak je jmenuje seznam dodacich listu (009 Seznam_Doklady_DodaciListy).
+        ZobrazitZaloveSVsemiProvozovnami = Plny_pristup
+        ZobrazitSoucinostProvozoven = VlastniKontakty
+        ZobrazitProvozovnu = VlastniStredisko
+        ZobrazitPripojenaStrediska = VlastniStrediskoAPripojene
+        ZobrazitProvozovnuRoleUzivatele = VlastniStrediskoUzivatele
+        ZobrazitPripojenaStrediskaRoleUzivatele = VlastniStrediskoUzivateleAPripojene
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>

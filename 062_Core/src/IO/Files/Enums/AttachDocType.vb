@@ -58,5 +58,7 @@ Public Enum AttachDocType
     IO_Suppliers = 30
     ''' <summary>Prilohy vydaneho dokladu v seznamu vydanych dokladu (052), tytez jako v jeho editoru.</summary>
     VydejkaDoDoklady = Dokument
+    ''' <summary>Prilohy prijateho dokladu (seznam prijatych dokladu 009), jako ostatni doklady.</summary>
+    Doklady_Prijate = Dokument
 End Enum
 End Namespace

@@ -32,6 +32,9 @@ Namespace NETCore.Doklady.Prijate.Enums
         JednoZobrazeni = Zbozi
         Zbozi_Sklad = Zbozi
         Zbozi_Materialy = Zbozi
+        ' Jak je jmenuji seznamy prijatych dokladu a dodacich listu (009) pri kopii do vydaneho dokladu.
+        Prijemka_na_sklad = Zbozi
+        NovaPolozka = Zbozi
 End Enum
 
     ''' <summary>Jak se prijaty doklad otevre (PCLDoklady.Open): normalne, nebo se v okne dodaciho

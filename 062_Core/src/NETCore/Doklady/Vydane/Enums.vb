@@ -65,6 +65,8 @@ Namespace NETCore.Doklady.Vydane.Enums
         Nabidky = 50
         ''' <summary>Faktura za body bonusoveho programu (052 frmAddDoklad, Doklad_Faktura_Za_Body).</summary>
         FakturaZaBody = 51
+        ''' <summary>Zadny druh (seznam dodacich listu 009).</summary>
+        Nedefinovano = Nedefinovan
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>

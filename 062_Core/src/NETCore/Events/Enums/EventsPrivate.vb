@@ -57,5 +57,8 @@ Public Enum EventsPrivate
     ''' <summary>Prepnout komunikator na verejny chat, resp. na zpravy (MainForm).</summary>
     SwitchToPublicChat = 145
     SwitchToMessages = 146
+    ''' <summary>Aktualizace seznamu (seznam prijatych dokladu 009), resp. seznamu dodacich listu (009).</summary>
+    E001_Aktualizace_Seznamu = 90
+    Refresh_Dodacilisty = 91
 End Enum
 End Namespace

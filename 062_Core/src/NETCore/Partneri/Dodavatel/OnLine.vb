@@ -14,6 +14,16 @@ Public Enum Suppliers
     Motorgal_PRO = 111
     GALLENEX_Stocks = 112
     Doplnky = 113
+    ''' <summary>Dodavatele, od nichz seznamy prijatych dokladu a dodacich listu (009) importuji doklady
+    ''' (soubory XML tychz dodavatelu maji druh jejich sluzby).</summary>
+    Hart = 90
+    SELBENIX = 91
+    MOTOROL = 92
+    HART_XML = Hart
+    ACI_XML = aci
+    Moto_Profil_XML = motoprofil
+    Polcar_XML = polcar
+    GALLENEX_Automotive_XML = gallenex
 End Enum
 
 ''' <summary>Volba on-line sluzby dodavatele a jeji nastaveni.</summary>

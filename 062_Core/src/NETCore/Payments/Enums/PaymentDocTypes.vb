@@ -20,5 +20,8 @@ Public Enum PaymentDocTypes
     Zapocet = 5
     ''' <summary>Uhrada vydaneho dokladu ze seznamu vydanych dokladu (052 hromadna uhrada).</summary>
     DocVydej = Prijem
+    ''' <summary>Uhrada prijateho dokladu ze seznamu prijatych dokladu, resp. dodacich listu (009).</summary>
+    Prijate_doklady = Prijem
+    UhradaProDoklad = Prijem
 End Enum
 End Namespace
