@@ -65,5 +65,7 @@ Public Enum AttachDocType
     Produkt = 13
     Skupina = 14
     Typy_Sluzeb = 15
+    ''' <summary>Prilohy prijateho dokladu (seznam prijatych dokladu 009), jako ostatni doklady.</summary>
+    Doklady_Prijate = Dokument
 End Enum
 End Namespace
