@@ -437,4 +437,9 @@ Public Class IForm
         Return TSaver.TranslateObject(Text)
     End Function
 
+    ''' <summary>Text prelozeny do aktivniho jazyka (008 seznam skupin: texty sloupcu v SQL).</summary>
+    Public Function Translate(ByVal Text As String) As String
+        Return TRL(Text)
+    End Function
+
 End Class

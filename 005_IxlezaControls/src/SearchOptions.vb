@@ -85,4 +85,6 @@ Public Enum SearchOptions
     Parametry = StartWith
     ' Uvodni stranka 020 (frmWelcome): hledani v popisu, kdekoli v textu.
     Description = Contains
+    ' 008's warehouse wizard (WHSWizard): the stored value equals the entered value.
+    StringEquals = Exact
 End Enum

@@ -26,8 +26,8 @@ Partial Public Class WHSWizard
             ShowStockValue()
 
             ' The guard keeps TecDoc.Init from running again when it is already initialized.
-            If Not TecDoc.Initialized Then
-                TecDoc.Init()
+            If Not Tecdoc.TecDoc.Initialized Then
+                Tecdoc.TecDoc.Init()
             End If
         End If
     End Sub

@@ -688,7 +688,7 @@ Public Class frmList_Skupiny
                 New SkladoveKarty.Skupina.MinMaxLock(True, Date.Now, "Locked by user", CurrentConnection.mdCurrent.User.ID, Nothing)
           Next
 
-          Core.NETCore.UI.MsgboxTranslated("Uzamčeno", MsgBoxStyle.Information)
+          Ixleza.Controls.UI.MsgboxTranslated("Uzamčeno", MsgBoxStyle.Information)
 
         Case "Odemknout"
 
@@ -702,7 +702,7 @@ Public Class frmList_Skupiny
                 New SkladoveKarty.Skupina.MinMaxLock(False, Date.Now, "Unlocked by user", CurrentConnection.mdCurrent.User.ID, Nothing)
           Next
 
-          Core.NETCore.UI.MsgboxTranslated("Odemčeno", MsgBoxStyle.Information)
+          Ixleza.Controls.UI.MsgboxTranslated("Odemčeno", MsgBoxStyle.Information)
 
         Case "PrevodMinMax"
 
@@ -759,7 +759,7 @@ Public Class frmList_Skupiny
         ' so far keep their new positions.
         If CancelTask Then Exit Do
 
-        Dim IDSkupiny As Integer = Products.Produkt.IDSkupina(Val(SqlReader.Item("ID_Produkt") & ""))
+        Dim IDSkupiny As Integer = Produkty.Produkt.IDSkupina(Val(SqlReader.Item("ID_Produkt") & ""))
         Dim IDSklad As Integer = Val(SqlReader.Item("ID_Sklad") & "")
         Dim Pozice As String = SkladoveKarty.Karta.UmisteniZjednodusene(SqlReader.Item("ID"))
         Dim ExistujiciPozice As String = SkladoveKarty.Skupina.UmisteniZjednodusene(IDSkupiny, IDSklad)

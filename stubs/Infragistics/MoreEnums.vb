@@ -98,6 +98,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Button
         Image
         None
+        FixedRight
     End Enum
     Public Enum GroupByRowInitialExpansionState
         [Default] = 0
@@ -289,6 +290,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Horizontal
         OutlookGroupBy
         Vertical
+        Standard = Vertical
     End Enum
     Public Enum SummaryPosition
         [Default] = 0

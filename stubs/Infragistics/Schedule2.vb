@@ -517,6 +517,7 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Enum TickmarkLocation
         [Default] = 0 : TopOrLeft : BottomOrRight : Both : None
         Inside
+        BothSides = Both
     End Enum
     Public Enum TrackBarViewStyle
         [Default] = 0 : Standard : Office2007 : ExcelWithPercent

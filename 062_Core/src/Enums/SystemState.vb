@@ -33,5 +33,7 @@ Public Enum SystemState
     DBType7 = AP_WORKING
     ''' <summary>Program jen zobrazuje (020 panel uzivatelu reaguje na udalosti jen v nem).</summary>
     POUZE_NAHLED = 40
+    ''' <summary>Program bezi pripojeny k datum (008 pruvodce skladem nacita jen v nem), jako AP_WORKING.</summary>
+    OnLine = AP_WORKING
 End Enum
 End Namespace

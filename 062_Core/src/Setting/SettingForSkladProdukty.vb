@@ -22,6 +22,10 @@ Public Class SettingForSkladProdukty
         Rozsirena_pozice_2 = Zakladni
         ''' <summary>Jednoducha pozice karty se zonami: karta nese text pozice z panelu umisteni (008).</summary>
         JednoduchoSeZonami = 101
+        ''' <summary>Seznam skupin (008): pozice skupin textem (Skupiny), rozsirene pozice skupin (Roztirene), dynamicke pozice (Dynamicke).</summary>
+        Skupiny = 102
+        Roztirene = 103
+        Dynamicke = 104
     End Enum
 
     ''' <summary>Pozice patri kartam (WHCard), nebo skupinam zbozi (WHGroup).</summary>
@@ -33,6 +37,9 @@ Public Class SettingForSkladProdukty
         Karta = WHCard
         ''' <summary>Jednoduche umisteni s krizenim: skladova karta panel umisteni skryje (008).</summary>
         Jednoduche_Umisteni_SKrizenim = 101
+        ''' <summary>Pozice patri skupinam zbozi (008 seznam a karta skupin), jako WHGroup.</summary>
+        Product = WHGroup
+        ProductLine = WHGroup
     End Enum
 
     ''' <summary>Typ umisteni ve skladu IDSklad (radek 70000001, spolecny vsem skladum).</summary>

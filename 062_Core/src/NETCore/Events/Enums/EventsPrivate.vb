@@ -57,5 +57,7 @@ Public Enum EventsPrivate
     ''' <summary>Prepnout komunikator na verejny chat, resp. na zpravy (MainForm).</summary>
     SwitchToPublicChat = 145
     SwitchToMessages = 146
+    ''' <summary>Do skladu pribyla nova pozice (008 seznam skupin se znovu nacte).</summary>
+    EventOnNewWearhousePositionAdded = 102
 End Enum
 End Namespace

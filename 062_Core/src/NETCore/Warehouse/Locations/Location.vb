@@ -46,5 +46,14 @@ Public Class Location
                "WHERE Dyn.ID_Sklad=" & CInt(IDSklad) & " AND Dyn.ID_Skupina=" & ColumnSkupina & " AND " &
                If(Typ = OnStockTypes.DeletedPosition, "isnull(Dyn.IsDeleted,0)=1", "isnull(Dyn.IsDeleted,0)<>1 AND " & If(Typ = OnStockTypes.WithStock, "isnull(Dyn.Qty,0) > 0", "isnull(Dyn.Qty,0) <= 0")) & ")"
     End Function
+
+    ''' <summary>
+    ''' Poddotaz vracejici v jednom radku (carkami) nazvy rozsirenych pozic skupiny ze sloupce
+    ''' ColumnSkupina ve skladu IDSklad (SKLAD_Karty_Skupiny_Pozice): platnych, s Deleted smazanych.
+    ''' </summary>
+    Public Shared Function ExtendedPositionsWithPatternInOneLine(ByVal ColumnSkupina As String, ByVal IDSklad As Integer, ByVal Deleted As Boolean) As String
+        Return "(SELECT string_agg(" & NazevPozice & ", ',') FROM SKLAD_Karty_Skupiny_Pozice Ext LEFT JOIN SKLAD_CIS_Pozice Poz ON Poz.ID=Ext.ID_Pozice " &
+               "WHERE Ext.ID_Sklad=" & CInt(IDSklad) & " AND Ext.ID_Skupina=" & ColumnSkupina & " AND isnull(Ext.Deleted,0)" & If(Deleted, "=1", "<>1") & ")"
+    End Function
 End Class
 End Namespace

@@ -14,16 +14,16 @@ Partial Public Class Karta
         End Try
     End Function
 
-    ''' <summary>Odstrani kartu ID.</summary>
-    Public Shared Sub Delete(ByVal ID As Integer)
+    ''' <summary>Odstrani kartu ID; vrati, zda nejakou kartu odstranil.</summary>
+    Public Shared Function Delete(ByVal ID As Integer) As Boolean
         Dim cm As New SqlCommand("DELETE FROM SKLAD_Karty WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
+            Return cm.ExecuteNonQuery() > 0
         Finally
             Database.Close(cm)
         End Try
-    End Sub
+    End Function
 
     Private Shared Function Soucet(ByVal SQL As String, ByVal ID As Integer, Optional ByVal Typ As Integer = 0) As Double
         Dim cm As New SqlCommand(SQL, Database.Connection)
