@@ -454,6 +454,9 @@ Public Class Rewriter
                         i += 2 : Continue While
                     ElseIf up = "WITH" AndAlso Tok(i + 1).Text = "(" AndAlso (Hints.Contains(Tok(i + 2).Text) OrElse Ddl) Then
                         i = Match(i + 1) + 1 : Continue While
+                    ElseIf up = "OPTION" AndAlso Tok(i + 1).Text = "(" AndAlso Tok(i + 2).Is_("MAXDOP", "RECOMPILE", "FAST", "HASH", "LOOP", "MERGE", "FORCE", "OPTIMIZE") Then
+                        ' A query's OPTION (...) hints (parallelism, plan): PostgreSQL plans on its own.
+                        i = Match(i + 1) + 1 : Continue While
                     ElseIf Tok(i + 1).Text = "(" AndAlso Tok(i + 1).Kind = TokKind.Op AndAlso Not NotFunctions.Contains(up) Then
                         Dim j = Match(i + 1)
                         Dim done = True
