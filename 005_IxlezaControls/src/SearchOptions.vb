@@ -87,4 +87,6 @@ Public Enum SearchOptions
     Description = Contains
     ' Editor vydejky (052): vychozi hledani, StartWith.
     NazevProjektu = StartWith
+    ' 008's warehouse wizard (WHSWizard): the stored value equals the entered value.
+    StringEquals = Exact
 End Enum

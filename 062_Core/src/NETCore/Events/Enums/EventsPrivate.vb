@@ -62,5 +62,7 @@ Public Enum EventsPrivate
     ''' <summary>Aktualizace seznamu (seznam prijatych dokladu 009), resp. seznamu dodacich listu (009).</summary>
     E001_Aktualizace_Seznamu = 90
     Refresh_Dodacilisty = 91
+    ''' <summary>Do skladu pribyla nova pozice (008 seznam skupin se znovu nacte).</summary>
+    EventOnNewWearhousePositionAdded = 102
 End Enum
 End Namespace
