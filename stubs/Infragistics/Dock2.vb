@@ -9,7 +9,7 @@ Namespace Infragistics.Win.UltraWinDock
         Protected Sub New()
         End Sub
         Public Property ChildPaneStyle As ChildPaneStyle
-        Public ReadOnly Property Panes As New List(Of DockablePaneBase)
+        Public ReadOnly Property Panes As New DockablePanesCollection(Me)
         Public Overrides Sub Show()
             For Each p In Panes
                 p.Show()

@@ -23,6 +23,11 @@ Namespace Infragistics.Win.UltraWinDock
         Public Property DockedBefore As Guid
         Public Property SelectedTabIndex As Integer
         Public Property FloatingLocation As Point
+        Public Sub New(location As DockedLocation, key As String)
+            Me.DockedLocation = location : Me.Key = key
+        End Sub
+        Public Property Key As String = ""
+        Friend Property Manager As UltraDockManager
     End Class
 
     ''' <summary>The dock areas of a manager; their control panes join the manager's ControlPanes.</summary>
@@ -47,6 +52,21 @@ Namespace Infragistics.Win.UltraWinDock
                 Next
             Next
         End Sub
+        Public Shadows Sub Add(area As DockAreaPane)
+            MyBase.Add(area)
+            area.Manager = _manager
+            For Each p In area.Panes.OfType(Of DockableControlPane)()
+                _manager.AddAreaPane(area, p)
+            Next
+        End Sub
+        Public Overloads Function Exists(key As String) As Boolean
+            Return Me.Any(Function(a) a.Key = key)
+        End Function
+        Default Public Overloads ReadOnly Property Item(key As String) As DockAreaPane
+            Get
+                Return Me.First(Function(a) a.Key = key)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A panel of the dock manager's (tab area, docking area, window).</summary>

@@ -633,7 +633,7 @@ Namespace Infragistics.Win.UltraWinDock
                 Next
             End Set
         End Property
-        Public ReadOnly Property ControlPanes As New List(Of DockableControlPane)
+        Public ReadOnly Property ControlPanes As New DockableControlPanesCollection
         Public ReadOnly Property DefaultPaneSettings As New DockPaneSettings
         Public ReadOnly Property DefaultGroupSettings As New DockGroupSettings
         Public ReadOnly Property NavigatorSettings As New NavigatorSettings
@@ -682,6 +682,11 @@ Namespace Infragistics.Win.UltraWinDock
             Next
             Return pane
         End Function
+        ''' <summary>A control pane put into one of this manager's dock areas.</summary>
+        Friend Sub AddAreaPane(area As DockAreaPane, pane As DockableControlPane)
+            pane.Manager = Me : pane.DockAreaPane = area
+            If Not ControlPanes.Contains(pane) Then ControlPanes.Add(pane)
+        End Sub
         Public Function PaneFromControl(c As Control) As DockableControlPane
             Return ControlPanes.FirstOrDefault(Function(p) p.Control Is c)
         End Function

@@ -77,6 +77,57 @@ Public Class UserInterface
     Public Shared Function DotazPredUkoncenim(ByVal IDUzivatel As Integer) As Boolean
         Return Hodnota(ID_DotazPredUkoncenim, IDUzivatel)
     End Function
+    ''' <summary>Soubor s ulozenym rozvrzenim panelu hlavniho okna pro klic a pracovni plochu.</summary>
+    Private Shared Function DockLayoutFile(ByVal Key As String, ByVal WorkingArea As Rectangle) As String
+        Dim Name As String = Key & "_" & WorkingArea.Width & "x" & WorkingArea.Height
+        For Each c As Char In Global.System.IO.Path.GetInvalidFileNameChars
+            Name = Name.Replace(c, "_"c)
+        Next
+        Return Global.System.IO.Path.Combine(DockLayoutFolder, Name & ".xml")
+    End Function
+
+    Private Shared ReadOnly Property DockLayoutFolder As String
+        Get
+            Return Global.System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "IxleZa", "Panely", CStr(CurrentConnection.mdCurrent.User.ID))
+        End Get
+    End Property
+
+    ''' <summary>Ulozi, ktere panely hlavniho okna jsou zavrene a pripnute (pro kazdou pracovni plochu zvlast).</summary>
+    Public Shared Sub Save_MainFormDockmanager(ByVal Dock As Infragistics.Win.UltraWinDock.UltraDockManager, ByVal Key As String, ByVal WorkingArea As Rectangle)
+        Dim Root As New Xml.Linq.XElement("Panely")
+        For Each Pane As Infragistics.Win.UltraWinDock.DockableControlPane In Dock.ControlPanes
+            Root.Add(New Xml.Linq.XElement("Panel", New Xml.Linq.XAttribute("Key", Pane.Key), New Xml.Linq.XAttribute("Closed", Pane.Closed), New Xml.Linq.XAttribute("Pinned", Pane.Pinned)))
+        Next
+        Global.System.IO.Directory.CreateDirectory(DockLayoutFolder)
+        Root.Save(DockLayoutFile(Key, WorkingArea))
+    End Sub
+
+    ''' <summary>Pouzije ulozene rozvrzeni: panely, ktere uz jsou, dostanou ulozeny stav; chybejici se vytvori
+    ''' nad ovladacim prvkem stejneho jmena v hostitelskem okne (bez oblasti, hlavni okno je zaradi).</summary>
+    Public Shared Sub Load_MainFormDockmanager(ByVal Dock As Infragistics.Win.UltraWinDock.UltraDockManager, ByVal Key As String, ByVal WorkingArea As Rectangle)
+        Dim File As String = DockLayoutFile(Key, WorkingArea)
+        If Not Global.System.IO.File.Exists(File) Then Exit Sub
+        For Each El As Xml.Linq.XElement In Xml.Linq.XElement.Load(File).Elements("Panel")
+            Dim PaneKey As String = El.Attribute("Key").Value
+            If Not Dock.ControlPanes.Exists(PaneKey) Then
+                If Dock.HostControl Is Nothing OrElse Not Dock.HostControl.Controls.ContainsKey(PaneKey) Then Continue For
+                Dim Ctl As Control = Dock.HostControl.Controls(PaneKey)
+                Dock.ControlPanes.Add(New Infragistics.Win.UltraWinDock.DockableControlPane(PaneKey, Ctl.Text, Ctl))
+            End If
+            Dock.ControlPanes(PaneKey).Closed = CBool(El.Attribute("Closed").Value)
+            Dock.ControlPanes(PaneKey).Pinned = CBool(El.Attribute("Pinned").Value)
+        Next
+    End Sub
+
+    ''' <summary>Smaze ulozena rozvrzeni vsech oken, jejichz klic zacina BaseKey, pro danou pracovni plochu.</summary>
+    Public Shared Sub Clear_MainFormDockManager(ByVal BaseKey As String, ByVal WorkingArea As Rectangle)
+        If Not Global.System.IO.Directory.Exists(DockLayoutFolder) Then Exit Sub
+        Dim Suffix As String = "_" & WorkingArea.Width & "x" & WorkingArea.Height & ".xml"
+        For Each File As String In Global.System.IO.Directory.GetFiles(DockLayoutFolder)
+            Dim Name As String = Global.System.IO.Path.GetFileName(File)
+            If Name.StartsWith(BaseKey) AndAlso Name.EndsWith(Suffix) Then Global.System.IO.File.Delete(File)
+        Next
+    End Sub
 End Class
 
 ''' <summary>Osobni nastaveni kontaktniho centra (GLOBAL_Setting_User): s fakturou tisknout i dodaci listy.</summary>
