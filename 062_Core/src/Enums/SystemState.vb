@@ -33,5 +33,7 @@ Public Enum SystemState
     DBType7 = AP_WORKING
     ''' <summary>Program jen zobrazuje (020 panel uzivatelu reaguje na udalosti jen v nem).</summary>
     POUZE_NAHLED = 40
+    ''' <summary>Program normalne nastartoval (020 panel linek), jako AP_WORKING.</summary>
+    NormalStart = AP_WORKING
 End Enum
 End Namespace

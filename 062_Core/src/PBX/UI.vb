@@ -44,5 +44,65 @@ Public Class UI
             NETCore.Database.Close(Cmd)
         End Try
     End Function
+    ''' <summary>Linka smi odposlouchavat hovory jinych linek (NETCOM_PhoneLines.CanListen).</summary>
+    Public Shared Function CanListen(ByVal Line As Integer) As Boolean
+        Return LinePermission(Line, "CanListen")
+    End Function
+
+    ''' <summary>Linka smi septat do hovoru jinych linek (NETCOM_PhoneLines.CanWhisper).</summary>
+    Public Shared Function CanWhisper(ByVal Line As Integer) As Boolean
+        Return LinePermission(Line, "CanWhisper")
+    End Function
+
+    ''' <summary>Linka smi vstoupit do hovoru jinych linek (NETCOM_PhoneLines.CanBarge).</summary>
+    Public Shared Function CanBarge(ByVal Line As Integer) As Boolean
+        Return LinePermission(Line, "CanBarge")
+    End Function
+
+    Private Shared Function LinePermission(ByVal Line As Integer, ByVal Column As String) As Boolean
+        If Line < 0 Then Return False
+        Dim Cmd As New SqlCommand("SELECT ISNULL(" & Column & ",0) FROM NETCOM_PhoneLines WHERE ID=@Line", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@Line", Line)
+            Return Val(Cmd.ExecuteScalar & "") = 1
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
+
+    ''' <summary>Pozadavek, aby linka Line odposlouchavala hovor na klapce Target (PHONE_CallRequests).</summary>
+    Public Shared Function RequestListenCall(ByVal Line As Integer, ByVal Target As String) As Boolean
+        Return RequestCall(Line, Target, "Listen")
+    End Function
+
+    ''' <summary>Pozadavek, aby linka Line septala do hovoru na klapce Target.</summary>
+    Public Shared Function RequestWhisperCall(ByVal Line As Integer, ByVal Target As String) As Boolean
+        Return RequestCall(Line, Target, "Whisper")
+    End Function
+
+    ''' <summary>Pozadavek, aby linka Line prevzala hovor z klapky Target.</summary>
+    Public Shared Function RequestPickupCall(ByVal Line As Integer, ByVal Target As String) As Boolean
+        Return RequestCall(Line, Target, "Pickup")
+    End Function
+
+    ''' <summary>Pozadavek, aby ustredna prepojila hovor linky Line na klapku Target.</summary>
+    Public Shared Function RequestTransferCall(ByVal Line As Integer, ByVal Target As String) As Boolean
+        Return RequestCall(Line, Target, "Transfer")
+    End Function
+
+    ''' <summary>Zapise pozadavek pro pomocny server ustredny; bez linky (-1) nic.</summary>
+    Private Shared Function RequestCall(ByVal Line As Integer, ByVal Target As String, ByVal Request As String) As Boolean
+        If Line < 0 Then Return False
+        Dim Cmd As New SqlCommand("INSERT INTO PHONE_CallRequests (Line, Target, Request, ID_Uzivatel, Datum) VALUES (@Line, @Target, @Request, @User, getdate())", NETCore.Database.Connection)
+        Try
+            Cmd.Parameters.AddWithValue("@Line", Line)
+            Cmd.Parameters.AddWithValue("@Target", Target & "")
+            Cmd.Parameters.AddWithValue("@Request", Request)
+            Cmd.Parameters.AddWithValue("@User", CurrentConnection.mdCurrent.User.ID)
+            Return Cmd.ExecuteNonQuery() > 0
+        Finally
+            NETCore.Database.Close(Cmd)
+        End Try
+    End Function
 End Class
 End Namespace

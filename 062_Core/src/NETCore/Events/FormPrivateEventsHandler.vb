@@ -13,7 +13,20 @@ Public Class FormPrivateEventsHandler
     ''' <summary>Seznam s danym ListHandle ma znovu nacist data (UI.UIPrivate.AddEventListChange).</summary>
     Public Event PrivateAddEventListChange(ByVal ListHandle As String)
 
+    ''' <summary>Prijimac zacal obsluhovat udalosti (EventsEnabled se zapnulo).</summary>
+    Public Event GlobalStartHandling()
+
+    Private iEventsEnabled As Boolean
     Public Property EventsEnabled As Boolean
+        Get
+            Return iEventsEnabled
+        End Get
+        Set(value As Boolean)
+            Dim Starting As Boolean = value AndAlso Not iEventsEnabled
+            iEventsEnabled = value
+            If Starting Then RaiseEvent GlobalStartHandling()
+        End Set
+    End Property
 
     Private ReadOnly iContext As System.Threading.SynchronizationContext
     Private iDisposed As Boolean

@@ -75,5 +75,13 @@ Public Enum Events
     SKLADM_Akce_RefreshPanelu = 47
     ''' <summary>Otevren pracovni den (MainFormV9).</summary>
     WorkingDayOpened = 48
+    ''' <summary>Telefonni ustredna (020 panely linek a hovoru): zmena viditelnych linek, nactene nastaveni,
+    ''' zmenene licence linek, zacatek obsluhy, zmena nastaveni telefonu, ukazat posledni hovory.</summary>
+    PhonePBXChangeSeting = 305
+    PhoneCurrentSettingLoaded = 306
+    PhoneLicencesIsChanged = 307
+    phoneStartHandling = 308
+    phonePhoneSettingsChanged = 309
+    NETCOM_PHONELOG_ShowLastsCalls = 310
 End Enum
 End Namespace
