@@ -13,3 +13,11 @@ CREATE TABLE PHONE_CallRequests (
     Datum datetime NULL
 )
 GO
+
+-- Whether a user may switch the warehouse in the main window (Core.NETCore.Users.User.PovolitZmenuSkladu).
+ALTER TABLE UZIVATELE ADD PovolitZmenuSkladu int NULL
+GO
+
+-- A centre's colour scheme for the main window's header (Core.NETCore.Strediska.UI.BranchScheme).
+ALTER TABLE PROVOZOVNY_CIS_Strediska ADD ColorScheme int NULL
+GO

@@ -11,7 +11,7 @@ Partial Public Class MainForm
 #Region "shortcut"
     Private Sub ShowEshopOrders()
         Try
-            If Settings.User.UserInterface.ShowEshopOrdersInMainHeader(CurrentConnection.mdCurrent.User.ID) Then
+            If Core.Settings.User.UserInterface.ShowEshopOrdersInMainHeader(CurrentConnection.mdCurrent.User.ID) Then
                 ' RunWorkerAsync throws if the worker is still running, so a refresh requested
                 ' mid-run is skipped and the pending result is kept.
                 If Not BGEshopOrders.IsBusy = True Then

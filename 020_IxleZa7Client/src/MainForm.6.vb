@@ -88,7 +88,7 @@ Partial Public Class MainForm
         If e.Tool.Key Like "*_FAV" Then
             ' Strips the four-character "_FAV" suffix to get the module name: "Sklad_FAV" gives
             ' "Sklad".
-            RunModule(Left(e.Tool.Key, e.Tool.Key.Length - 4), False)
+            RunModule(Strings.Left(e.Tool.Key, e.Tool.Key.Length - 4), False)
         End If
 
         'oblibeny panel

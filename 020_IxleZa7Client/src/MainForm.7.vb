@@ -61,7 +61,7 @@ Partial Public Class MainForm
         If Core.Settings.User.UserInterface.DotazPredUkoncenim(Core.CurrentConnection.mdCurrent.User.ID) = True Then
 
             'dotaz na odhlášení 
-            Dim DR As MsgBoxResult = UI.MsgboxTranslated(Translator.LocalizedString(133), MsgBoxStyle.YesNo, , "")
+            Dim DR As MsgBoxResult = Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(133), MsgBoxStyle.YesNo, , "")
 
             ' Answering No stops the close here, so the drawer, the window state and the panes are
             ' not touched.
@@ -78,9 +78,9 @@ Partial Public Class MainForm
         'nezapomenout odemknout, může totiž vypadnou proud.
 
         If PSSettings.PouzivatPokladniSystem = True AndAlso Core.NETCore.Hardware.CashDesk.IsKasaLocked = True AndAlso Core.NETCore.Hardware.CashDesk.KasaLockedForUserID = Core.CurrentConnection.mdCurrent.User.ID Then
-            Dim DR3 As MsgBoxResult = UI.MsgboxTranslated("Máte blokovanou pokladní zásuvku! Přejete si zásuvku odblokovat pro ostatní uživatele ?", MsgBoxStyle.YesNo)
+            Dim DR3 As MsgBoxResult = Ixleza.Controls.UI.MsgboxTranslated("Máte blokovanou pokladní zásuvku! Přejete si zásuvku odblokovat pro ostatní uživatele ?", MsgBoxStyle.YesNo)
             If DR3 = MsgBoxResult.Yes Then
-                Dim DR4 As MsgBoxResult = UI.MsgboxTranslated("Přejete si pokladní zásuvku nyní otevřít ?", MsgBoxStyle.YesNo)
+                Dim DR4 As MsgBoxResult = Ixleza.Controls.UI.MsgboxTranslated("Přejete si pokladní zásuvku nyní otevřít ?", MsgBoxStyle.YesNo)
                 If DR4 = MsgBoxResult.Yes Then
                     ' The settings are loaded again before opening. Only the Quido interface opens
                     ' the tray; with any other interface nothing opens, but the unlock below still
@@ -110,7 +110,7 @@ Partial Public Class MainForm
             'pokud chceme pouze restart aplikace - nyní pouze offline module - u operačk by měly být nahrazeny jinýn typem 
         Else
             'jinak pouze zavřeme
-            [Shared].sApp.ExitApplication(False)
+            IxlezaApplicationFramework.AppFramework.ActiveFramework.ExitApplication(False)
         End If
 
     End Sub

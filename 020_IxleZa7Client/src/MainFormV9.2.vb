@@ -73,7 +73,7 @@ Partial Public Class MainFormV9
         ' The question is asked only when the user's setting asks for it. Answering No cancels
         ' closing and skips everything below, so the drawer stays locked and no layout is
         ' saved.
-        If Settings.User.UserInterface.DotazPredUkoncenim(CurrentConnection.mdCurrent.User.ID) AndAlso UI.MsgboxTranslated("Opravdu ukončit?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.No Then
+        If Core.Settings.User.UserInterface.DotazPredUkoncenim(CurrentConnection.mdCurrent.User.ID) AndAlso UI.MsgboxTranslated("Opravdu ukončit?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.No Then
             e.Cancel = True
         Else
 
@@ -174,7 +174,7 @@ Partial Public Class MainFormV9
             Case NETCore.Events.Enums.Events.EshopOrderReceived
                 ' The e-shop order dialog opens only when the current user's setting enables
                 ' it.
-                If Settings.User.Orders.ShowDialogOnEshopOrderReceived(CurrentConnection.mdCurrent.User.ID) Then
+                If Core.Settings.User.Orders.ShowDialogOnEshopOrderReceived(CurrentConnection.mdCurrent.User.ID) Then
                     Objednavka.GetInterface.UIShowEshopOrderDialog()
                 End If
 

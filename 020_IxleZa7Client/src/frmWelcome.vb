@@ -211,7 +211,7 @@ Public Class frmWelcome
         Dim uItem As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
         ' The company address lines are always listed. The branch block is added only when the
         ' branch address differs from it.
-        Dim adr As Core.Setting.Structures.Adresa = Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaSidla(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo)
+        Dim adr As Core.Shared.Setting.Structures.Adresa = Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaSidla(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo)
         uItem = uBar.Groups("SIDLO").Items.Add("_Nazev", adr.Nazev)
         uItem.Settings.AppearancesSmall.Appearance.FontData.Bold = Infragistics.Win.DefaultableBoolean.True
         uItem.Settings.AppearancesSmall.Appearance.FontData.Italic = Infragistics.Win.DefaultableBoolean.True
@@ -227,7 +227,7 @@ Public Class frmWelcome
 
         ' zobrazuje adresu provozovny pouze tehdy, pokud se lisi od adresy sidla firmy
         If Not Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaProvozovnyStejnaJakoSidlo(Core.CurrentConnection.mdCurrent.IDProvozovna) Then
-            Dim adrProvozovny As Core.Setting.Structures.Adresa = Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaProvozovny(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.CurrentConnection.mdCurrent.IDProvozovna)
+            Dim adrProvozovny As Core.Shared.Setting.Structures.Adresa = Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaProvozovny(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.CurrentConnection.mdCurrent.IDProvozovna)
 
             ' An empty-text item styled as a separator divides the branch address from the company
             ' address.

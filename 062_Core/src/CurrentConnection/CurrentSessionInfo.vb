@@ -11,10 +11,13 @@ Public Class CurrentSessionInfo
         iIDSklad = IDSklad
     End Sub
 
-    Public ReadOnly Property IDStredisko As Integer
+    Public Property IDStredisko As Integer
         Get
             Return iIDStredisko
         End Get
+        Set(ByVal value As Integer)
+            iIDStredisko = value
+        End Set
     End Property
 
     Public Property IDSklad As Integer

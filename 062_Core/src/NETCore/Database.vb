@@ -34,5 +34,17 @@ Public Class Database
         Return cStringDate(d, "")
     End Function
 
+
+    ''' <summary>Verze databazoveho serveru (stavovy radek hlavniho okna).</summary>
+    Public Shared ReadOnly Property SQLServerVersion As String
+        Get
+            Dim cm As New SqlCommand("SELECT 1", Connection)
+            Try
+                Return cm.Connection.ServerVersion
+            Finally
+                Close(cm)
+            End Try
+        End Get
+    End Property
 End Class
 End Namespace

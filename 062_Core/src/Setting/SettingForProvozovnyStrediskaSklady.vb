@@ -68,6 +68,11 @@ Namespace Setting
             End Try
         End Function
 
+        ''' <summary>Adresa provozovny IDProvozovna je stejna jako adresa sidla (PROVOZOVNY.ADR_JakoSidlo).</summary>
+        Public Shared Function AdresaProvozovnyStejnaJakoSidlo(ByVal IDProvozovna As Integer) As Boolean
+            Return Core.Shared.Sidla.Sidlo.AdresaProvozovnyStejnaJakoSidlo(IDProvozovna)
+        End Function
+
     End Class
 
 End Namespace

@@ -57,5 +57,56 @@ Public Class UI
         End Using
     End Function
 
+    ''' <summary>Barevna schemata stredisek (PROVOZOVNY_CIS_Strediska.ColorScheme), jimiz se hlavni okno odlisi podle strediska.</summary>
+    Public Enum BranchColorSchemes
+        CSch_HGreenCyan = 0
+        CSch_Blue = 1
+        CSch_VioletDark = 2
+        CSch_Green = 3
+        CSch_Red = 4
+        CSch_VioletPink = 5
+        CSch_Ocean = 6
+        CSch_Orange = 7
+    End Enum
+
+    ''' <summary>Barvy hlavicky (dve barvy prechodu a pisma) a oddelovacu menu pro schema strediska.</summary>
+    Public Class BranchColorSchemeInfo
+        Public Property Scheme As BranchColorSchemes = BranchColorSchemes.CSch_Blue
+        Public Property BgColor1 As Color
+        Public Property BgColor2 As Color
+        Public Property FoColor As Color
+        Public Property SplitterBg1 As Color
+        Public Property SplitterBg2 As Color
+    End Class
+
+    ''' <summary>Schema strediska IDStredisko; nenastavene nebo nezname = modre.</summary>
+    Public Shared Function BranchScheme(ByVal IDStredisko As Integer) As BranchColorSchemeInfo
+        Dim Info As New BranchColorSchemeInfo
+        Dim cm As New SqlCommand("SELECT ColorScheme FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDStredisko)
+            Dim Hodnota As Object = cm.ExecuteScalar
+            If Hodnota IsNot Nothing AndAlso Not IsDBNull(Hodnota) AndAlso [Enum].IsDefined(GetType(BranchColorSchemes), CInt(Hodnota)) Then Info.Scheme = CType(CInt(Hodnota), BranchColorSchemes)
+        Finally
+            Database.Close(cm)
+        End Try
+        Dim Zaklad As Color
+        Select Case Info.Scheme
+            Case BranchColorSchemes.CSch_HGreenCyan : Zaklad = Color.FromArgb(0, 150, 136)
+            Case BranchColorSchemes.CSch_VioletDark : Zaklad = Color.FromArgb(74, 35, 90)
+            Case BranchColorSchemes.CSch_Green : Zaklad = Color.FromArgb(46, 125, 50)
+            Case BranchColorSchemes.CSch_Red : Zaklad = Color.FromArgb(183, 28, 28)
+            Case BranchColorSchemes.CSch_VioletPink : Zaklad = Color.FromArgb(136, 14, 79)
+            Case BranchColorSchemes.CSch_Ocean : Zaklad = Color.FromArgb(1, 87, 155)
+            Case BranchColorSchemes.CSch_Orange : Zaklad = Color.FromArgb(230, 81, 0)
+            Case Else : Zaklad = Color.FromArgb(21, 101, 192)
+        End Select
+        Info.BgColor1 = Zaklad
+        Info.BgColor2 = ControlPaint.Dark(Zaklad)
+        Info.FoColor = Color.White
+        Info.SplitterBg1 = ControlPaint.Light(Zaklad)
+        Info.SplitterBg2 = Zaklad
+        Return Info
+    End Function
 End Class
 End Namespace

@@ -545,5 +545,16 @@ Public Class User
             Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>Uzivatel IDUzivatel smi menit sklad (UZIVATELE.PovolitZmenuSkladu = 1).</summary>
+    Public Shared Function PovolitZmenuSkladu(ByVal IDUzivatel As Integer) As Boolean
+        Dim cm As New SqlCommand("SELECT isnull(PovolitZmenuSkladu,0) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDUzivatel)
+            Return Val(cm.ExecuteScalar & "") = 1
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

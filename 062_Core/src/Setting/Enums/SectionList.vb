@@ -7,5 +7,10 @@ Public Enum SectionList
     MZDY_NAVRHY = 61
     ''' <summary>Mzdove skupiny (MZDY_CIS_Skupiny).</summary>
     SallaryGroups = 62
+    ''' <summary>Strediska (PS_Strediska) a sklady (SP_Sklady), jak je otevira hlavni okno 020.</summary>
+    Strediska = 21
+    Areas = Strediska
+    PF_Sklady = 34
+    Storages = PF_Sklady
 End Enum
 End Namespace

@@ -77,6 +77,13 @@ Public Class UserInterface
     Public Shared Function DotazPredUkoncenim(ByVal IDUzivatel As Integer) As Boolean
         Return Hodnota(ID_DotazPredUkoncenim, IDUzivatel)
     End Function
+
+    Friend Const ID_ShowEshopOrdersInMainHeader As Integer = 30000050
+
+    ''' <summary>Hlavicka hlavniho okna ukazuje pocet neprevzatych objednavek z e-shopu (020 MainForm).</summary>
+    Public Shared Function ShowEshopOrdersInMainHeader(ByVal IDUzivatel As Integer) As Boolean
+        Return Hodnota(ID_ShowEshopOrdersInMainHeader, IDUzivatel)
+    End Function
     ''' <summary>Soubor s ulozenym rozvrzenim panelu hlavniho okna pro klic a pracovni plochu.</summary>
     Private Shared Function DockLayoutFile(ByVal Key As String, ByVal WorkingArea As Rectangle) As String
         Dim Name As String = Key & "_" & WorkingArea.Width & "x" & WorkingArea.Height
