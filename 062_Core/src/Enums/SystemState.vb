@@ -35,5 +35,7 @@ Public Enum SystemState
     POUZE_NAHLED = 40
     ''' <summary>Program bezi pripojeny k datum (008 pruvodce skladem nacita jen v nem), jako AP_WORKING.</summary>
     OnLine = AP_WORKING
+    ''' <summary>Program normalne nastartoval (020 panel linek), jako AP_WORKING.</summary>
+    NormalStart = AP_WORKING
 End Enum
 End Namespace
