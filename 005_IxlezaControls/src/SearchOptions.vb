@@ -87,4 +87,6 @@ Public Enum SearchOptions
     Description = Contains
     ' Editor vydejky (052): vychozi hledani, StartWith.
     NazevProjektu = StartWith
+    ' Kontaktni centrum (016, frmContactCenter_Retail): obecne hledani, kdekoli v textu.
+    adGeneral = Contains
 End Enum

@@ -1,5 +1,6 @@
 Imports System.ComponentModel
 Imports Ixleza.Controls.Dialogy
+Imports Ixleza.Controls.UI
 Imports InterfaceDefinition
 Imports Ixleza.Controls
 Imports Core

@@ -1,3 +1,4 @@
+Imports UI = Core.NETCore.UserInterface.UI
 Imports System.ComponentModel
 Imports Ixleza.Controls
 Imports Infragistics.Win.UltraWinListView

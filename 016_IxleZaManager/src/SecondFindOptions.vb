@@ -41,7 +41,7 @@ Public Class SecondFindOptions
     End Sub
 
     Private Sub btnAddSkupina_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAddSkupina.Click
-        Dim ID_Skupina As Long = Produkty.Skupina.GetNew.AddGroupFastMode(iSearchNumber, "", "", -1, "", 0.0, False, True, True)
+        Dim ID_Skupina As Long = Core.NETCore.Produkty.Skupina.GetNew.AddGroupFastMode(iSearchNumber, "", "", -1, "", 0.0, False, True, True)
         If ID_Skupina > 0 Then
             ' OK with Tag still -1 tells the caller a group card was created rather than a search
             ' chosen.

@@ -1,4 +1,4 @@
-Imports IxleZa.Core
+Imports Core
 Imports Core.Enums
 Imports IxleZa.Partneri
 Imports Ixleza.CRM
@@ -6,7 +6,7 @@ Imports Ixleza.Controls
 Imports Ixleza.Scheduler
 Imports Ixleza.ZakazkovyRezim
 Imports Ixleza.Dodavatele
-Imports IxleZa.Core.NETCore.Catalogs
+Imports Core.NETCore.Catalogs
 Imports Core.Shared
 Imports Infragistics.Win.UltraWinTabControl
 
@@ -49,11 +49,11 @@ Partial Public Class frmContactCenter
             ' until a partner is chosen.
             CtlPartnerCreditInfo1.InitControl(-1)
             CtlPartnerSellInfo1.InitControl(-1)
-            AX_Manager_Kosik1.ZobrazitVsechnaStrediska = Settings.User.ConatactCenter.ZobrazovatVsechnaStrediska(CurrentConnection.mdCurrent.User.ID)
+            AX_Manager_Kosik1.ZobrazitVsechnaStrediska = Core.Settings.User.ConatactCenter.ZobrazovatVsechnaStrediska(CurrentConnection.mdCurrent.User.ID)
             AX_Manager_Kosik1.IDPartner = -1
             AX_Manager_Kosik1.IsInitialized = True
             AX_Manager_Kosik1.Nacist(0, "", False)
-            OnEnterSearchFullText = Settings.User.WelcomePage.OnEnterSearchFullText(CurrentConnection.mdCurrent.User.ID)
+            OnEnterSearchFullText = Core.Settings.User.WelcomePage.OnEnterSearchFullText(CurrentConnection.mdCurrent.User.ID)
 
             ' The three phone tabs are shown only when the phone server is licensed.
             If CurrentConnection.mdCurrent.Licence.ServerSide.PhoneServer.Allowed Then
@@ -67,7 +67,7 @@ Partial Public Class frmContactCenter
             End If
             ' When the user setting shows warnings as a tab, the inline warning view on
             ' AX_Zakaznik1 is turned off.
-            If Settings.User.ConatactCenter.VystrahyJakoZalozka(CurrentConnection.mdCurrent.User.ID) = True Then
+            If Core.Settings.User.ConatactCenter.VystrahyJakoZalozka(CurrentConnection.mdCurrent.User.ID) = True Then
                 AX_Zakaznik1.ViewVystrahy = False
             End If
 
@@ -256,7 +256,7 @@ Partial Public Class frmContactCenter
         ' counts as created and gets loaded.
         If e.KeyCode = Keys.Insert And e.Shift = False And e.Control = False And e.Alt = False Then
             Dim idSkupina As Integer
-            idSkupina = Produkty.Skupina.GetNew.AddGroupFastMode(Me.txtHledat.Text, "", "", -1, "", 0, True, False, False)
+            idSkupina = Core.NETCore.Produkty.Skupina.GetNew.AddGroupFastMode(Me.txtHledat.Text, "", "", -1, "", 0, True, False, False)
             If idSkupina > 0 Then
                 DoplnZbozi(idSkupina)
             End If
@@ -342,7 +342,7 @@ Partial Public Class frmContactCenter
 
             ' The result is read as follows: -2 offers the other searches, -1 does nothing, and
             ' any other value is a group loaded by DoplnZbozi.
-            Dim idskupina As Integer = NETCore.Produkty.UI.List_Skupiny(Me.txtHledat.Text, Me.cboHledatJak.SelectedItem.DataValue, Me.CboHledatKde.SelectedItem.DataValue, True, False, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, False)
+            Dim idskupina As Integer = Core.NETCore.Produkty.UI.List_Skupiny(Me.txtHledat.Text, Me.cboHledatJak.SelectedItem.DataValue, Me.CboHledatKde.SelectedItem.DataValue, True, False, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, False)
 
             If idskupina = -2 Then
                 If Me.CboHledatKde.SelectedIndex > 1 Then

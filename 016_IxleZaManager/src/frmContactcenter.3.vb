@@ -1,3 +1,6 @@
+Imports UI = Ixleza.Controls.UI
+Imports ErrorHandler = Core.NETCore.UI.ErrorHandler
+Imports Database = Core.NETCore.Database
 Imports IxleZa.Cross
 Imports IxleZa.Poptavky
 Imports IxleZa.Objednavky
@@ -254,7 +257,7 @@ Partial Public Class frmContactCenter
 
       ' Vystrahy
       If IDKontakt > 0 Then
-         If Partner.MaVystrahy(IDKontakt) Then
+         If Partner.get_MaVystrahy(IDKontakt) Then
             ' The warnings tab is shown and selected only when the partner has warnings and
             ' ViewVystrahy is False. When ViewVystrahy is True, the tab's visibility is left as it
             ' was.
@@ -286,11 +289,11 @@ Partial Public Class frmContactCenter
          ' Payment types other than cash and transfer leave the previous label text in place.
          Select Case Partner.PaymentType(AX_Zakaznik1.IDKontakt)
 
-            Case Payments.Enums.PaymentTypes.CashMoney
-               lblMinimizedPaymentType.Text = LoadObject(Me, "msgpaymenttype", "Hotově")
+            Case NETCore.Payments.Enums.PaymentTypes.CashMoney
+               lblMinimizedPaymentType.Text = TSaver.LoadObject(Me, "msgpaymenttype", "Hotově")
 
-            Case Payments.Enums.PaymentTypes.Transfers
-               lblMinimizedPaymentType.Text = LoadObject(Me, "msgpaymenttype", "Převodním příkazem")
+            Case NETCore.Payments.Enums.PaymentTypes.Transfers
+               lblMinimizedPaymentType.Text = TSaver.LoadObject(Me, "msgpaymenttype", "Převodním příkazem")
          End Select
             Partner.PaymentType(AX_Zakaznik1.IDKontakt).ToString()
 

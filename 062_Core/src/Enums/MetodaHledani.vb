@@ -109,5 +109,11 @@ Namespace Enums
         ZacinaTimto = Zacina
         ZACINUJE = Zacina
         Začátek = Zacina
+        ' Kontaktni centrum (016, frmContactCenter): nabidka zpusobu hledani v poradi svych popisku
+        ' (zacina, konci, obsahuje, rovna se textu).
+        Begin = Zacina
+        Exact = Konci
+        Any = Obsahuje
+        Includes = Presne
     End Enum
 End Namespace

@@ -75,5 +75,48 @@ Public Class Licence
         Return iModules.Contains(Key)
     End Function
 
+    ''' <summary>Funkce, kterou licence povoluje podle klice (ModuleLicenced).</summary>
+    Public Class LicencedFeature
+        Private iLicence As Licence
+        Private iKey As String
+        Friend Sub New(ByVal Owner As Licence, ByVal Key As String)
+            iLicence = Owner
+            iKey = Key
+        End Sub
+        Public ReadOnly Property Allowed As Boolean
+            Get
+                Return iLicence.ModuleLicenced(iKey)
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>Funkce klienta, ktere licence povoluje.</summary>
+    Public Class ClientSideFeatures
+        Public ReadOnly TecDoc As LicencedFeature
+        Friend Sub New(ByVal Owner As Licence)
+            TecDoc = New LicencedFeature(Owner, "TECDOC")
+        End Sub
+    End Class
+
+    ''' <summary>Serverove sluzby, ktere licence povoluje.</summary>
+    Public Class ServerSideFeatures
+        Public ReadOnly PhoneServer As LicencedFeature
+        Friend Sub New(ByVal Owner As Licence)
+            PhoneServer = New LicencedFeature(Owner, "PHONESERVER")
+        End Sub
+    End Class
+
+    Public ReadOnly Property ClientSide As ClientSideFeatures
+        Get
+            Return New ClientSideFeatures(Me)
+        End Get
+    End Property
+
+    Public ReadOnly Property ServerSide As ServerSideFeatures
+        Get
+            Return New ServerSideFeatures(Me)
+        End Get
+    End Property
+
 End Class
 End Namespace

@@ -111,5 +111,12 @@ Public Class ConatactCenter
     Public Shared Function CallCenterModeActive(ByVal IDUzivatel As Integer) As Boolean
         Return UserInterface.Hodnota(ID_CallCenterModeActive, IDUzivatel)
     End Function
+
+    Friend Const SET_VystrahyJakoZalozka As Integer = 30000062
+
+    ''' <summary>Vystrahy partnera ukazat jako zalozku kontaktniho centra (016).</summary>
+    Public Shared Function VystrahyJakoZalozka(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(SET_VystrahyJakoZalozka, IDUzivatel)
+    End Function
 End Class
 End Namespace

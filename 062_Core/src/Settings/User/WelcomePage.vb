@@ -43,5 +43,12 @@ Public Class WelcomePage
     Public Shared Function Zobrazit_Akce(ByVal IDUzivatel As Integer) As Boolean
         Return UserInterface.Hodnota(ID_Zobrazit_Akce, IDUzivatel)
     End Function
+
+    Friend Const SET_OnEnterSearchFullText As Integer = 30000063
+
+    ''' <summary>Enter v hledani kontaktniho centra (016) hleda fulltextem.</summary>
+    Public Shared Function OnEnterSearchFullText(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(SET_OnEnterSearchFullText, IDUzivatel)
+    End Function
 End Class
 End Namespace

@@ -13,5 +13,8 @@ Public Enum PaymentTypes
     ''' <summary>Factoringova smlouva.</summary>
     FactoringContract = 5
     Zapocet = 4
+    ' Kontaktni centrum (016): popisek formy uhrady partnera.
+    CashMoney = Cash
+    Transfers = BankTransfer
 End Enum
 End Namespace
