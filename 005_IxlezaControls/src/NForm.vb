@@ -10,6 +10,8 @@ Public Class NForm
         Valid = _ConfirmDialog
         Close = 2
         Disabled = _none
+        ' Hledani v OE ceniku (016, GetOEItem): Enter obslouzi ovladaci prvek sam.
+        HandleControl = _none
     End Enum
 
 #Region "Local Variables"

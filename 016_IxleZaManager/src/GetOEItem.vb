@@ -72,7 +72,7 @@ Public Class GetOEItem
     ''' </summary>
     Private Sub GetOEItem_OnValidateForm(ByRef Valid As Boolean) Handles MyBase.OnValidateForm
         If IxleZaGrid1.Selected.Rows.Count = 0 Then
-            UI.MsgboxTranslated(TSaver.LoadObject(Me, "NotSelectedItem", "Není vybrán žádný záznam."), DialogType.Information)
+            UI.MsgboxTranslated(TSaver.LoadObject(Me, "NotSelectedItem", "Není vybrán žádný záznam."), MsgBoxStyle.Information)
             Valid = False
         End If
     End Sub

@@ -8,6 +8,7 @@ Imports Ixleza.ZakazkovyRezim
 Imports Ixleza.Dodavatele
 Imports Core.NETCore.Catalogs
 Imports Core.Shared
+Imports Core.Shared.NETCore.Produkty.Enums
 Imports Infragistics.Win.UltraWinTabControl
 
 Imports Ixleza

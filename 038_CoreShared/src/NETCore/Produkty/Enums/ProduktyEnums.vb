@@ -39,6 +39,12 @@ Public Enum FindOptions
   ProductDescriptionEshop = 6
   OENumber = 7
   All = 9
+  ' Kontaktni centrum (016, frmContactCenter): nabidka, kde hledat.
+  ProductNumber = ProductCode
+  Manufacturer = ProductBrand
+  Note = ProductDescriptionInternal
+  WebContentShort = ProductDescriptionEshop
+  OE_Number = OENumber
 End Enum
 
 Public Enum NumberType
