@@ -89,4 +89,6 @@ Public Enum SearchOptions
     NazevProjektu = StartWith
     ' 008's warehouse wizard (WHSWizard): the stored value equals the entered value.
     StringEquals = Exact
+    ' Kontaktni centrum (016, frmContactCenter_Retail): obecne hledani, kdekoli v textu.
+    adGeneral = Contains
 End Enum
