@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Dotaz na pohyby skladovych karet, spolecny prehledum ctlPohyb_Karta, ctlPohyb_Skupina a
-''' ctlPohybMultiskupina: polozka (ID), doklad (cislo, datum, druh pohybu), sklad karty, produkt,
+''' ctlPohybMultiskupina (a plneni mrizky, ktere sdili i ctlDeletedItems): polozka (ID), doklad (cislo, datum, druh pohybu), sklad karty, produkt,
 ''' mnozstvi prijate a vydane a ceny.
 ''' </summary>
 Friend Module Pohyby
@@ -17,9 +17,14 @@ Friend Module Pohyby
                                            "INNER JOIN SKLAD_Karty ON DOKLADY_Polozky.ID_SkladKarta = SKLAD_Karty.ID " &
                                            "LEFT OUTER JOIN SKLAD_Produkty ON SKLAD_Karty.ID_Produkt = SKLAD_Produkty.ID " &
                                            "WHERE " & Podminka & " ORDER BY DOKLADY_Prijemky.Datum DESC, DOKLADY_Polozky.ID DESC", Core.NETCore.Database.Connection)
+        cm.Parameters.AddWithValue("@ID", ID)
+        cm.Parameters.AddWithValue("@Sklad", IDSklad)
+        Naplnit(Grid, cm)
+    End Sub
+
+    ''' <summary>Naplni Grid radky dotazu cm (i s jeho parametry) a prikaz zavre.</summary>
+    Public Sub Naplnit(ByVal Grid As Core.IxleZaGrid, ByVal cm As SqlClient.SqlCommand)
         Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@Sklad", IDSklad)
             Dim dt As New DataTable
             Using da As New SqlClient.SqlDataAdapter(cm)
                 da.Fill(dt)

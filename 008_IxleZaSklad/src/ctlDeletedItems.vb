@@ -23,17 +23,7 @@ Public Class ctlDeletedItems
         Dim cm As New SqlClient.SqlCommand("SELECT S.ID, D.Cislo, S.Mnozstvi_Vydej, S.Cena_MJ_PoSleve, S.Deleted_IDAction, S.Deleted_IDUzivatel, S.Deleted_Date " &
                                            "FROM DOKLADY_Polozky_Storno S LEFT JOIN DOKLADY_Prijemky D ON D.ID = S.ID_Prijemka " &
                                            "WHERE S.ID_SkladKarta = @ID ORDER BY S.Deleted_Date DESC, S.ID DESC", Core.NETCore.Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDKarta)
-            Dim dt As New DataTable
-            Using da As New SqlClient.SqlDataAdapter(cm)
-                da.Fill(dt)
-            End Using
-            IxleZaGrid1.DataSource = dt
-        Catch ex As Exception
-            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
-        Finally
-            Core.NETCore.Database.Close(cm)
-        End Try
+        cm.Parameters.AddWithValue("@ID", IDKarta)
+        Pohyby.Naplnit(IxleZaGrid1, cm)
     End Sub
 End Class
