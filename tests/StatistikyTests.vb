@@ -197,4 +197,34 @@ Public Class StatistikyTests
         Dim r = Radek(Find(Of UltraGrid)(f, "Grd"), "Osoba", Jmeno)
         Assert.Equal(700.0, CDbl(r.Cells("1").Value))
     End Sub
+    <Fact>
+    Public Sub HodnoceniDodavatele()
+        ' Hodnocení dodavatele (046's partner card, BI.IUI.IFC.ShowUISupplierInfo): the supplier's
+        ' claim on his product and his order's line with what came of it.
+        Value("UPDATE SKLAD_Produkty SET ID_Dodavatel=" & Partner & " WHERE ID=" & Produkt)
+        Insert("REKLAMACE", "INSERT INTO REKLAMACE (ID_Produkt, Cislo, DT_Prijeti, Mnozstvi) VALUES (" & Produkt & ", N'R041', getdate(), 2)")
+        Dim Objednavka = Insert("OBJEDNAVKY", "INSERT INTO OBJEDNAVKY (ID_Typ, Datum, ID_Kontakt, Cislo_Objednavky) VALUES (2, getdate(), " & Partner & ", N'O041')")
+        Insert("OBJEDNAVKY_Polozky", "INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, Produkt_Text, Mnozstvi, Mnozstvi_Dodano) VALUES (" & Objednavka & ", " & Produkt & ", N'P041', 8, 6)")
+        Core.NETCore.BI.IUI.IFC = New IxleZa.Statistiky.PCL
+        Core.NETCore.BI.IUI.IFC.ShowUISupplierInfo(Partner, True)
+        Dim f = Application.OpenForms.OfType(Of IxleZa.Statistiky.frmSupplierStat).Single
+        Dim Reklamace = Find(Of UltraGrid)(Find(Of Control)(f, "CtlSupplierReclamationStat1"), "Grd")
+        Assert.Equal(2.0, CDbl(Radek(Reklamace, "Cislo", "R041").Cells("Mnozstvi").Value))
+        Dim r = Radek(Find(Of UltraGrid)(Find(Of Control)(f, "CtlSupplierOrderStat1"), "Grd"), "Cislo_Objednavky", "O041")
+        Assert.Equal(6.0, CDbl(r.Cells("Mnozstvi_Dodano").Value))
+    End Sub
+
+    <Fact>
+    Public Sub SkladovaPolozka()
+        ' The stock item's statistics (008's stock card, BI.IUI.IFC.ShowUIStockItemInfo): the
+        ' supplier's card in the warehouse with its receipt's buying price.
+        Value("UPDATE SKLAD_Produkty SET ID_Dodavatel=" & Partner & " WHERE ID=" & Produkt)
+        Dim Skupina = CInt(Value("SELECT ID_Parent FROM SKLAD_Produkty WHERE ID=" & Produkt))
+        Core.NETCore.BI.IUI.IFC = New IxleZa.Statistiky.PCL
+        Core.NETCore.BI.IUI.IFC.ShowUIStockItemInfo(Skupina, Sklad, Partner, False)
+        Dim f = Application.OpenForms.OfType(Of IxleZa.Statistiky.frmStockItem).Single
+        Dim Grid = Find(Of UltraGrid)(Find(Of Control)(f, "CtlStockItemsPriceHistory1"), "Grd")
+        WaitFor(Function() Grid.Rows.Count > 0)
+        Assert.Equal(5.0, CDbl(Grid.Rows(0).Cells("Cena").Value))
+    End Sub
 End Class

@@ -5,7 +5,7 @@
 Public Class ctlSupplierOrderStat
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents Grd As New Core.IxleZaGrid With {.Dock = DockStyle.Fill}
+    Friend WithEvents Grd As New Core.IxleZaGrid With {.Name = "Grd", .Dock = DockStyle.Fill}
 
     Public Sub New()
         Controls.Add(Grd)

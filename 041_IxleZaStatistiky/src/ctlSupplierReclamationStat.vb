@@ -5,7 +5,7 @@
 Public Class ctlSupplierReclamationStat
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents Grd As New Core.IxleZaGrid With {.Dock = DockStyle.Fill}
+    Friend WithEvents Grd As New Core.IxleZaGrid With {.Name = "Grd", .Dock = DockStyle.Fill}
 
     ''' <summary>Dodavatel, jehož reklamace se ukazují (nastaví Nacist).</summary>
     Public Property iIDDodavatel As Integer = -1
