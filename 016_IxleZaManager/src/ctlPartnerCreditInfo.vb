@@ -54,7 +54,7 @@ Public Class ctlPartnerCreditInfo
             ' This shadows the field of the same name; the ID comes from the RunWorkerAsync
             ' argument.
             Dim iIDPartner As Integer = Val(e.Argument)
-            Dim CreditInfo As Core.NETCore.Partneri.PartnerCreditInfo = Core.NETCore.Partneri.Kredit.StavKreditu(iIDPartner, True)
+            Dim CreditInfo As InterfaceDefinition.RALMETECInformation.PartnerCreditInfo = Core.NETCore.Partneri.Kredit.StavKreditu(iIDPartner, True)
             Dim er As ExchangeRates.ExchnageRate
 
             ' Only the amounts of a partner whose currency differs from the home currency are
@@ -97,7 +97,7 @@ Public Class ctlPartnerCreditInfo
     End Sub
     Private Sub bg_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bg.RunWorkerCompleted
         If Not e.Cancelled Then
-            Dim CreditInfo As Core.NETCore.Partneri.PartnerCreditInfo = e.Result
+            Dim CreditInfo As InterfaceDefinition.RALMETECInformation.PartnerCreditInfo = e.Result
 
             ' Kredit
             lblCelkem.Text = Format(CreditInfo.CreditTotal, "# ### ##0")

@@ -38,6 +38,7 @@ Public Class ExchangeRates
         COMMON = _base
         Pokladna = Payment
         BasicCurrency = _base
+        Uknown = _base
         Supplier = BuyPriceCalculation
         GetPurchasePrice = BuyPriceCalculation
         ProductPrice = SellPriceCalculation
@@ -152,7 +153,7 @@ Public Class ExchangeRates
     ''' Uses the configured period and the current moment; only the date parts of Now reach the
     ''' queries.
     ''' </summary>
-    Public Shared Function GetExchnageRate2(ByVal Type As UsingTypes, ByVal IDCurrency As Integer, ByVal IDCustomer As Integer) As ExchnageRate
+    Public Shared Function GetExchnageRate2(Optional ByVal Type As UsingTypes = UsingTypes._base, Optional ByVal IDCurrency As Integer = -1, Optional ByVal IDCustomer As Integer = -1) As ExchnageRate
         Return GetExchnageRate(Type, IDCurrency, SettingForMenaKurz.ObdobiKurzu, Now, IDCustomer)
     End Function
     ''' <summary>

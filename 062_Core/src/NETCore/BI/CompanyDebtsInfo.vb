@@ -74,5 +74,13 @@ Public Class CompanyDebtsInfo
         End Try
         Return l
     End Function
+    ''' <summary>Pohledavky jednoho partnera (Partneri.Kredit.StavKreditu).</summary>
+    Public Shared Function DebtsByPartnerSpecific(ByVal IDPartner As Integer) As DebtsInfo
+        Dim i As New DebtsInfo
+        For Each r In Read("d.ID_Kontakt", " AND d.ID_Kontakt=@ID", IDPartner)
+            Add(i, r.Value)
+        Next
+        Return i
+    End Function
 End Class
 End Namespace

@@ -717,6 +717,7 @@ Public Class Partner
         ppSYSTEM = 1
         Profil = 2
         ppPROFILE = 2
+        forbidden = 0
     End Enum
 
     ''' <summary>Rezim objednavek partnera (SYSTEM_Kontakty.CustomOrderOption).</summary>
