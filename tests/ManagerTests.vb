@@ -4,8 +4,8 @@ Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>
 ''' 016 Manager on the SQL Server stand-in: the contact centre's basket (AX_Manager_Kosik, as
-''' frmContactCenter hosts it) and its list (ctlKosik). The contact centre itself (MANAGER_1) is
-''' still out of the build (it hosts 052's and 053's lists that are out).
+''' frmContactCenter hosts it) and its list (ctlKosik); the contact centre itself (MANAGER_1) with the
+''' partner's credit and turnover panels.
 ''' </summary>
 <Collection("Start")>
 Public Class ManagerTests
@@ -13,15 +13,21 @@ Public Class ManagerTests
 
     ' The program runs in Czech: the list writes its dates as the Czech culture does.
     Private ReadOnly Kultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
     Private Const Ours = " IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016%')"
 
     Public Sub New(Fixture As StartFixture)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Threading.Thread.CurrentThread.CurrentCulture = Kultura
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt" & Ours & ")")
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt" & Ours)
         Value("DELETE FROM SKLAD_Kosik WHERE ID_Zakaznik" & Ours)
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'TEST016%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016%'")
@@ -61,5 +67,39 @@ Public Class ManagerTests
             Assert.Equal("TEST016P", Rows(0).Cells("Kod_Produktu").Value & "")
             Assert.Equal(2.0, CDbl(Rows(0).Cells("Mnozstvi_Pozadavek").Value))
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' MANAGER_1 as the program opens it (the holder set as the application framework sets it):
+    ''' the contact centre shows, and choosing a customer fills its credit panel with the unpaid
+    ''' invoice past its due date and its turnover panel with this month's invoiced amount.
+    ''' </summary>
+    <Fact>
+    Public Sub ContactCentreShowsThePartnersCreditAndTurnover()
+        Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel, ID_Mena, KreditPredSplatnosti, KreditPoSplatnosti) VALUES (N'Test 016 C', 0, 1, " &
+                              Core.NETCore.WorldRegions.Currency.Currency.ID & ", 10000, 2000)")
+        Dim Faktura = Insert("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, Datum, Splatnost, Uhrazeno) VALUES (2, 1, " & Zakaznik & ", getdate(), dateadd(day, -3, getdate()), 500)")
+        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, Cena_Celkem_PoSleve) VALUES (@ID, 3500)", Faktura)
+        Core.NETCore.Manager.Manager.SetNew(IxleZa.Manager.PCL.GetNew)
+        Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(2))
+        Core.NETCore.Manager.Manager.GetInterface.ShowDefaultInterface()
+        Dim F = IxleZa.Manager.Manager.DefaultManagerInterface
+        Try
+            Assert.True(F.Visible)
+            Core.NETCore.Manager.Manager.GetInterface.ShowDefaultInterface(Zakaznik, 0)
+            Dim Kredit = Find(Of IxleZa.Manager.ctlPartnerCreditInfo)(F, "CtlPartnerCreditInfo1")
+            Dim Obrat = Find(Of IxleZa.Manager.ctlPartnerSellInfo)(F, "CtlPartnerSellInfo1")
+            Dim Konec = Now.AddSeconds(20)
+            Do While (Find(Of Control)(Kredit, "lblPoSplatnosti").Text <> Format(3000.0, "# ### ##0") OrElse
+                      Find(Of Control)(Obrat, "lblAktual").Text <> Format(3500.0, "# ### ##0")) AndAlso Now < Konec
+                Application.DoEvents()
+            Loop
+            Assert.Equal(Format(3000.0, "# ### ##0"), Find(Of Control)(Kredit, "lblPoSplatnosti").Text)
+            Assert.Equal(Format(10000.0, "# ### ##0"), Find(Of Control)(Kredit, "lblCelkem").Text)
+            Assert.True(Find(Of Control)(Kredit, "picWarning").Visible)
+            Assert.Equal(Format(3500.0, "# ### ##0"), Find(Of Control)(Obrat, "lblAktual").Text)
+        Finally
+            F.Close()
+        End Try
     End Sub
 End Class
