@@ -37,3 +37,20 @@ Friend Module Pohyby
         End Try
     End Sub
 End Module
+
+''' <summary>
+''' Panel prehledu 008 (pohyby karet, odstranene polozky): jedna mrizka IxleZaGrid1 pres cely panel,
+''' kterou plni Pohyby.Nacist nebo Pohyby.Naplnit.
+''' </summary>
+Public Class PohybyPanel
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents IxleZaGrid1 As Core.IxleZaGrid
+
+    Public Sub New()
+        IxleZaGrid1 = New Core.IxleZaGrid
+        IxleZaGrid1.Dock = DockStyle.Fill
+        IxleZaGrid1.Name = "IxleZaGrid1"
+        Me.Controls.Add(IxleZaGrid1)
+    End Sub
+End Class

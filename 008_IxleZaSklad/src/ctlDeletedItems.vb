@@ -3,19 +3,10 @@
 ''' s ID_SkladKarta karty, s dokladem, mnozstvim, uzivatelem a datem odstraneni, nejnovejsi nahore.
 ''' </summary>
 Public Class ctlDeletedItems
-    Inherits System.Windows.Forms.UserControl
-
-    Friend WithEvents IxleZaGrid1 As Core.IxleZaGrid
+    Inherits PohybyPanel
 
     ''' <summary>Nastavi se prvnim nactenim; okno podle nej nacita az pri otevreni zalozky.</summary>
     Public Property IsInitialized As Boolean = False
-
-    Public Sub New()
-        IxleZaGrid1 = New Core.IxleZaGrid
-        IxleZaGrid1.Dock = DockStyle.Fill
-        IxleZaGrid1.Name = "IxleZaGrid1"
-        Me.Controls.Add(IxleZaGrid1)
-    End Sub
 
     ''' <summary>Nacte odstranene polozky karty IDKarta.</summary>
     Public Sub Nacist(ByVal IDKarta As Integer)

@@ -4,19 +4,10 @@
 ''' Okno cte vybranou polozku z IxleZaGrid1 (ID, Mnozstvi_Prijem).
 ''' </summary>
 Public Class ctlPohyb_Karta
-    Inherits System.Windows.Forms.UserControl
-
-    Friend WithEvents IxleZaGrid1 As Core.IxleZaGrid
+    Inherits PohybyPanel
 
     ''' <summary>Nastavi se prvnim nactenim; okno podle nej nacita az pri otevreni zalozky.</summary>
     Public Property IsInitialized As Boolean = False
-
-    Public Sub New()
-        IxleZaGrid1 = New Core.IxleZaGrid
-        IxleZaGrid1.Dock = DockStyle.Fill
-        IxleZaGrid1.Name = "IxleZaGrid1"
-        Me.Controls.Add(IxleZaGrid1)
-    End Sub
 
     ''' <summary>Nacte pohyby karty IDKarta.</summary>
     Public Sub Nacist(ByVal IDKarta As Integer)
