@@ -112,6 +112,10 @@ Public Class IFormButton
         Office2007Blue = Blue
         Office2007Black = Silver
         Office2010Black = Silver
+        ' Jmena z panelu autorizace uvolneni (020 dpReleaseAutorization); cerveny model tu neni.
+        QatarWhite = Silver
+        QatarGreen = SeaGrass
+        QatarRed = Blue
     End Enum
 
     Public Enum ButtonState

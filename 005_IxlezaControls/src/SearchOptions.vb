@@ -91,4 +91,6 @@ Public Enum SearchOptions
     StringEquals = Exact
     ' Kontaktni centrum (016, frmContactCenter_Retail): obecne hledani, kdekoli v textu.
     adGeneral = Contains
+    ' Autorizace uvolneni (020 dpReleaseAuthorizeForm): rozsah datumu, hleda jako DateRange.
+    Date_From_To = StartWith
 End Enum

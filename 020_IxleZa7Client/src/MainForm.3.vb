@@ -30,7 +30,7 @@ Partial Public Class MainForm
         Try
             ' This runs off the UI thread, so it only sets e.Result. Any failure yields 0, which
             ' hides the label.
-            e.Result = UI.UntakenEshopOrders
+            e.Result = NETCore.Objednavky.Odberatele.UI.UntakenEshopOrders
         Catch ex As Exception
             e.Result = 0
         End Try

@@ -13,6 +13,7 @@ Imports Core.NETCore
 Imports Core.NETCore.DatabaseGetData
 Imports Core.Logging
 Imports Core.NETCore.Objednavky.Odberatele
+Imports UI = Ixleza.Controls.UI
 Imports Core.NETCore.Documents
 Imports Core.NETCore.Products.Product
 Imports Core.NETCore.UserInterface.IDS

@@ -16,5 +16,8 @@ Public Class FormManager
         Show(Form, Owner)
     End Sub
 
+    ''' <summary>Hlavni okno programu, jak je preda start (MapClasses).</summary>
+    Public Shared Property MainForm As IMainForm
+
 End Class
 End Namespace
