@@ -7,7 +7,8 @@ Imports Core.Login.Enums
 ''' MainDockingPanes creates and initialises when shown) on Core's release engine (AutoFinisher):
 ''' customers whose orders have their dispatch suspended and hold stock that could be released
 ''' are listed; authorising the customer lifts the suspension, authorising items
-''' (dpReleaseAuthorizeForm) forces the release of the ticked items only.
+''' (dpReleaseAuthorizeForm) forces the release of the ticked items only. Beside it, the count of
+''' e-shop order items that the main window's header shows.
 ''' </summary>
 <Collection("Start")>
 Public Class ClientReleaseTests
@@ -173,5 +174,26 @@ Public Class ClientReleaseTests
         Assert.True(Core.NETCore.Objednavky.Odberatele.Polozka.EnforceSuspendedRelease(InStock))
         Assert.False(Core.NETCore.Objednavky.Odberatele.Polozka.EnforceSuspendedRelease(OutOfStock))
         Assert.True(Core.NETCore.Objednavky.Odberatele.Objednavka.ReleaseSuspended(Suspended))
+    End Sub
+
+    ''' <summary>
+    ''' The main window's e-shop header (MainForm.ShowEshopOrders) counts the open items of the
+    ''' centre's e-shop orders of the last four days that nobody took over: not an item taken over,
+    ''' one fully delivered, an older order or an order entered by a user.
+    ''' </summary>
+    <Fact>
+    Public Sub EshopHeader_CountsOpenItemsNobodyTookOver()
+        Dim Before = Core.NETCore.Objednavky.Odberatele.UI.UntakenEshopOrders
+        Dim Customer = NewPartner("Zákazník e-shopu")
+        Dim Goods = NewProduct("ESH-01", 0)
+        Dim Shop = CInt(Run("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, ID_Stredisko, ID_Kontakt, ID_Uzivatel) VALUES (1, @p0, 1, @p1, -55); SELECT SCOPE_IDENTITY()", Now.AddHours(-2), Customer))
+        Item(Shop, Goods, 2, 10)
+        Run("UPDATE OBJEDNAVKY_Polozky SET IDResitel=1 WHERE ID=@p0", Item(Shop, Goods, 1, 10))
+        Run("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Dodano=1 WHERE ID=@p0", Item(Shop, Goods, 1, 10))
+        Dim Old = CInt(Run("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, ID_Stredisko, ID_Kontakt, ID_Uzivatel) VALUES (1, @p0, 1, @p1, -61); SELECT SCOPE_IDENTITY()", Now.AddDays(-6), Customer))
+        Item(Old, Goods, 1, 10)
+        Dim Counter = CInt(Run("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, ID_Stredisko, ID_Kontakt, ID_Uzivatel) VALUES (1, @p0, 1, @p1, 1); SELECT SCOPE_IDENTITY()", Now, Customer))
+        Item(Counter, Goods, 1, 10)
+        Assert.Equal(Before + 1, Core.NETCore.Objednavky.Odberatele.UI.UntakenEshopOrders)
     End Sub
 End Class
