@@ -12,6 +12,8 @@ Public Class NForm
         Disabled = _none
         ' Hledani v OE ceniku (016, GetOEItem): Enter obslouzi ovladaci prvek sam.
         HandleControl = _none
+        ' Rezervace dodavatele (008): Enter prejde na dalsi prvek.
+        MoveNext = _NextTabControl
     End Enum
 
 #Region "Local Variables"

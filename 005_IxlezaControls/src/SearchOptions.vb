@@ -91,4 +91,5 @@ Public Enum SearchOptions
     StringEquals = Exact
     ' Kontaktni centrum (016, frmContactCenter_Retail): obecne hledani, kdekoli v textu.
     adGeneral = Contains
+    StartsWith = StartWith
 End Enum

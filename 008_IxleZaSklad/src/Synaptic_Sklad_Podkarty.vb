@@ -207,7 +207,7 @@ Public Class Synaptic_Sklad_Podkarty
                 Case "KartaDodavatele"
                     If Grd.Selected.Rows.Count > 0 AndAlso Grd.SelectedID("ID_Dodavatel") > 0 Then
                         ' The second argument is the module name and method name joined by "_".
-                        Partneri.Partner.GetNew.Open(Grd.SelectedID("ID_Dodavatel"), MethodBase.GetCurrentMethod().Module.Name.ToString & "_" & MethodBase.GetCurrentMethod().Name.ToString)
+                        Core.NETCore.Partneri.Partner.GetNew.Open(Grd.SelectedID("ID_Dodavatel"), MethodBase.GetCurrentMethod().Module.Name.ToString & "_" & MethodBase.GetCurrentMethod().Name.ToString)
                     End If
 
 

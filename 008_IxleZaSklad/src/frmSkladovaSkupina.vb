@@ -15,13 +15,13 @@ Public Class frmSkladovaSkupina
         Core.NETCore.SystemResources.ResourceManager.RegisterForm(Me)
         ' The warning stays on the card for as long as the form is open.
         If Core.NETCore.Produkty.Skupina.Archived(IDSkupina) Then
-            IxlezaInfoPanel1.InitInfoPanel("ARCHIVACE", "Karta skupiny produktů, která je nadřazena této skladové kartě je archivována.", IxlezaInfoPanel.LabelTypes.ltWarning, False)
+            IxlezaInfoPanel1.InitInfoPanel("ARCHIVACE", "Karta skupiny produktů, která je nadřazena této skladové kartě je archivována.", Core.IxlezaInfoPanel.LabelTypes.ltWarning, False)
         Else
             IxlezaInfoPanel1.CloseInfoPanel()
         End If
 
         ' The positions panel is shown only when the warehouse tracks locations per product line.
-        If Setting.SettingForSkladProdukty.LocationLevel(IDSklad) = Core.Setting.SettingForSkladProdukty.WHLocationLevel.ProductLine Then
+        If Core.Setting.SettingForSkladProdukty.LocationLevel(IDSklad) = Core.Setting.SettingForSkladProdukty.WHLocationLevel.ProductLine Then
             pnPositions.Visible = True
         Else
             pnPositions.Visible = False
@@ -63,7 +63,7 @@ Public Class frmSkladovaSkupina
 
             ' Min and max are loaded and editable at group level only under these two priority
             ' settings. Otherwise the editors stay disabled.
-            iJeMinNaSkupine = (Setting.SettingForSkladProdukty.PrioritaMinMaxZustatkuSkladovaKarta = Core.Setting.SettingForSkladProdukty.PriorityMinMaxZustatkuSkladovaKarta.SkupinaVariantyPodruh Or Setting.SettingForSkladProdukty.PrioritaMinMaxZustatkuSkladovaKarta = Core.Setting.SettingForSkladProdukty.PriorityMinMaxZustatkuSkladovaKarta.VariantyPodruh)
+            iJeMinNaSkupine = (Core.Setting.SettingForSkladProdukty.PrioritaMinMaxZustatkuSkladovaKarta = Core.Setting.SettingForSkladProdukty.PriorityMinMaxZustatkuSkladovaKarta.SkupinaVariantyPodruh Or Core.Setting.SettingForSkladProdukty.PrioritaMinMaxZustatkuSkladovaKarta = Core.Setting.SettingForSkladProdukty.PriorityMinMaxZustatkuSkladovaKarta.VariantyPodruh)
 
             If iJeMinNaSkupine Then
                 Dim cmdSumy As New SqlClient.SqlCommand
@@ -118,11 +118,11 @@ Public Class frmSkladovaSkupina
         If rsSumy.Read Then
             Me.LblMinimum.Text = Format(Core.NETCore.Database.cSysnum(rsSumy.Item("Minimum_MJ") & ""), "#0")
             Me.LblMaximum.Text = Format(Core.NETCore.Database.cSysnum(rsSumy.Item("Maximum_MJ") & ""), "#0")
-            Me.lblHodnota.Text = Format(Core.NETCore.Database.cSysnum(rsSumy.Item("FIFO_Hodnota") & ""), "# ### ##0.00") & " " & Core.NETCore.Ciselniky.Ciselnik.GetItem(Core.Setting.SettingForMenaKurz.HlavniObchodniMena, MenaItems.Nazev)
+            Me.lblHodnota.Text = Format(Core.NETCore.Database.cSysnum(rsSumy.Item("FIFO_Hodnota") & ""), "# ### ##0.00") & " " & Core.NETCore.Ciselniky.Ciselnik.GetItem(Core.Setting.SettingForMenaKurz.HlavniObchodniMena, Core.NETCore.Ciselniky.CiselnikMenyEnum.Nazev)
         Else
             Me.LblMinimum.Text = Format(0, "#0")
             Me.LblMaximum.Text = Format(0, "#0")
-            Me.lblHodnota.Text = Format(0, "# ### ##0.00") & " " & Core.NETCore.Ciselniky.Ciselnik.GetItem(Core.Setting.SettingForMenaKurz.HlavniObchodniMena, MenaItems.Nazev)
+            Me.lblHodnota.Text = Format(0, "# ### ##0.00") & " " & Core.NETCore.Ciselniky.Ciselnik.GetItem(Core.Setting.SettingForMenaKurz.HlavniObchodniMena, Core.NETCore.Ciselniky.CiselnikMenyEnum.Nazev)
         End If
         Core.NETCore.Database.Close(rsSumy, cmdSumy)
 
@@ -133,7 +133,7 @@ Public Class frmSkladovaSkupina
         Me.lblkDispozici.Text = Format(Core.NETCore.Database.cSysnum(MJ_Rezervace_Skupina.MJDispozice), "#0.0")
 
         ' Ordered quantity is looked up by the warehouse's IDStredisko, not by the warehouse id.
-        Dim MJObjednanouDodavatele As Double = Core.NETCore.Warehouse.SkladoveKarty.Skupina.MJObjednanoUDodavatele(iIDSkupina, NETCore.Warehouse.Sklady.IDStredisko(iIDSklad))
+        Dim MJObjednanouDodavatele As Double = Core.NETCore.Warehouse.SkladoveKarty.Skupina.MJObjednanoUDodavatele(iIDSkupina, Core.NETCore.Warehouse.Sklady.IDStredisko(iIDSklad))
         Me.lblObjednanouDodavatele.Text = Format(MJObjednanouDodavatele, "#0.0")
         ' Stock in all warehouses minus stock in this one. For example, 120 in total and 30 here
         ' shows 90.
@@ -191,7 +191,7 @@ Public Class frmSkladovaSkupina
             Case "Oprava"
                 ' Only a supervisor may run the movement repair. Nacist reloads afterwards so the
                 ' card shows the repaired figures.
-                If CurrentConnection.mdCurrent.User.IsSupervisor Then
+                If Core.CurrentConnection.mdCurrent.User.IsSupervisor Then
                     Core.NETCore.Produkty.Slucovani.OpravitChybnePohyby(Me.iIDSkupina)
                     Nacist()
                     Ixleza.Controls.UI.MsgboxTranslated("Hotovo.", MsgBoxStyle.Information, Nothing, "")

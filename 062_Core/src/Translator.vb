@@ -162,4 +162,9 @@ Public Class Translator
         Return q & " AS [" & [Alias] & "]"
     End Function
 
+    ''' <summary>SQL vyraz: nazev druhu pohybu dynamicke pozice (NETCore.Warehouse.Enums.DynamicLocationMovementType) hodnoty Vyraz.</summary>
+    Public Shared Function TSQLDynamicLocationMovementTypes(ByVal Vyraz As String, ByVal [Alias] As String) As String
+        Return TSQLCase(Vyraz, [Alias], {CInt(NETCore.Warehouse.Enums.DynamicLocationMovementType.Change), "Změna"})
+    End Function
+
 End Class

@@ -128,6 +128,7 @@ Namespace Infragistics.Win.UltraWinTree
     End Enum
     Public Enum ShowEditorButtons
         [Default] = 0 : Always : ActiveAndHotTracked : ActiveNode : ForSelectedNode : ForSelectedNodeRegardlessOfFocus : ActiveAndMouseEnter : MouseEnterElement : Never
+        MouseEnter = MouseEnterElement
     End Enum
     Public Enum SortType
         [Default] = 0 : None : Ascending : Descending

@@ -261,6 +261,9 @@ Public Class SettingForSkladProdukty
         SkupinovaKarta = 1 'MaterialoveSkupiny
         SkladovaKarta = 2 'Sklad
         BezPriority = 3 'zadna
+        ' Karta skupiny (008): minimum a maximum nese skupina.
+        SkupinaVariantyPodruh = SkupinovaKarta
+        VariantyPodruh = 160
     End Enum
     Public Shared Property PrioritaMinMaxZustatkuSkladovaKarta As PriorityMinMaxZustatkuSkladovaKarta
         Get

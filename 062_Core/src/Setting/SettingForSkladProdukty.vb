@@ -26,6 +26,7 @@ Public Class SettingForSkladProdukty
         Skupiny = 102
         Roztirene = 103
         Dynamicke = 104
+        Dynamicky = Dynamicke
     End Enum
 
     ''' <summary>Pozice patri kartam (WHCard), nebo skupinam zbozi (WHGroup).</summary>

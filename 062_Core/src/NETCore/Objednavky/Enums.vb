@@ -10,5 +10,6 @@ Public Enum TypObjednavky
     Obj_odberatele = 1
     Odberatelská = 1
     ObjednanoDodavatel = 2
+    Odberatelska = 1
 End Enum
 End Namespace

@@ -26,5 +26,21 @@ Public Class Slucovani
             Database.Close(cm)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Oprava pohybu skupiny IDSkupina (karta skupiny 008): polozky dokladu na kartach produktu skupiny,
+    ''' jejichz produkt se neshoduje s produktem karty (napr. po slouceni karet), dostanou produkt sve karty.
+    ''' </summary>
+    Public Shared Sub OpravitChybnePohyby(ByVal IDSkupina As Integer)
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Produkt=(SELECT SKLAD_Karty.ID_Produkt FROM SKLAD_Karty WHERE SKLAD_Karty.ID=DOKLADY_Polozky.ID_SkladKarta) " &
+                                 "WHERE ID_SkladKarta IN (SELECT SKLAD_Karty.ID FROM SKLAD_Karty JOIN SKLAD_Produkty ON SKLAD_Produkty.ID=SKLAD_Karty.ID_Produkt WHERE SKLAD_Produkty.ID=@Skupina OR SKLAD_Produkty.ID_Parent=@Skupina) " &
+                                 "AND isnull(ID_Produkt,-1) <> (SELECT SKLAD_Karty.ID_Produkt FROM SKLAD_Karty WHERE SKLAD_Karty.ID=DOKLADY_Polozky.ID_SkladKarta)", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
 End Class
 End Namespace

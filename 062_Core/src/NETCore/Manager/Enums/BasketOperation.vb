@@ -4,5 +4,9 @@ Public Enum BasketOperation
     Normal = 0
     Modified = 1
     Rejected = 2
+    ' Rezervace dodavatele (008 frmRezervaceDodavatel): polozka ceka na odpoved (ozve se), rezervace v kosiku a prosla rezervace.
+    WaitForAnswer = Modified
+    BasketReservation = 160
+    ReservationExpired = 161
 End Enum
 End Namespace
