@@ -119,4 +119,30 @@ Public Class SkladSkupinaTests
         Assert.False(Min.Enabled)
         Assert.False(Find(Of Control)(K, "nm_Maximum").Enabled)
     End Sub
+
+    ''' <summary>
+    ''' The card's Oprava tool (supervisor): a movement on a card of the group that names another product
+    ''' gets its card's product back.
+    ''' </summary>
+    <Fact>
+    Public Sub GroupCard_OpravaRepairsMovementProduct()
+        Dim Karta = CInt(Value("SELECT SKLAD_Karty.ID FROM SKLAD_Karty JOIN SKLAD_Produkty ON SKLAD_Produkty.ID=SKLAD_Karty.ID_Produkt WHERE SKLAD_Produkty.ID_Parent=@ID", Skupina))
+        Dim Pohyb = CInt(Value("INSERT INTO DOKLADY_Polozky (ID_SkladKarta, ID_Produkt, Mnozstvi_Vydej) VALUES (@ID, -5, 1); SELECT SCOPE_IDENTITY()", Karta))
+        Try
+            Dim K = KartaSkupiny()
+            Dim Bar = DirectCast(K.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(K), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+            Using Tick As New Timer With {.Interval = 150}
+                AddHandler Tick.Tick, Sub()
+                                          Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                          If f IsNot Nothing Then f.DialogResult = DialogResult.OK
+                                      End Sub
+                Tick.Start()
+                GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools("Oprava")})
+                Tick.Stop()
+            End Using
+            Assert.Equal(CInt(Value("SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@ID", Karta)), CInt(Value("SELECT ID_Produkt FROM DOKLADY_Polozky WHERE ID=@ID", Pohyb)))
+        Finally
+            Value("DELETE FROM DOKLADY_Polozky WHERE ID=@ID", Pohyb)
+        End Try
+    End Sub
 End Class

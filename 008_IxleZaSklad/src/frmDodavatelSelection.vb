@@ -42,7 +42,7 @@ Public Class frmDodavatelSelection
             ' profiles exist.
             CType(tbProfiles.Tools("cboKonfigurace"), Infragistics.Win.UltraWinToolbars.ComboBoxTool).ValueList.ValueListItems.Add(-1, "-1. (základní konfigurace)")
             cmdProfiles.CommandText = "SELECT * FROM GLOBAL_SuplierDownConfiguration where id>-1 Order by Name "
-            cmdProfiles.Connection = Database.Connection
+            cmdProfiles.Connection = Core.NETCore.Database.Connection
             rProfiles = cmdProfiles.ExecuteReader
             While rProfiles.Read
                 ' The text is the ID, a dot and the name, plus the description in brackets only
@@ -63,9 +63,9 @@ Public Class frmDodavatelSelection
                 End If
             Next
         Catch ex As Exception
-            ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
-            Database.Close(rProfiles, cmdProfiles)
+            Core.NETCore.Database.Close(rProfiles, cmdProfiles)
         End Try
     End Sub
 
@@ -101,36 +101,36 @@ Public Class frmDodavatelSelection
         Get
             ' The NOLOCK hint reads without shared locks, so a save that has not committed yet can
             ' be returned.
-            Dim cmdSQLr As New SqlClient.SqlCommand("SELECT XmlConfig from GLOBAL_SuplierDownConfiguration with (nolock) where ID=" & ID, Database.Connection)
+            Dim cmdSQLr As New SqlClient.SqlCommand("SELECT XmlConfig from GLOBAL_SuplierDownConfiguration with (nolock) where ID=" & ID, Core.NETCore.Database.Connection)
             ' Concatenating with an empty string turns a missing row or a NULL column into an
             ' empty string, which LoadFromXML treats as nothing to load.
             Dim ReturnValue As String = cmdSQLr.ExecuteScalar & ""
-            Database.Close(cmdSQLr)
+            Core.NETCore.Database.Close(cmdSQLr)
             Return ReturnValue
         End Get
         Set(ByVal Value As String)
-            Setting.Service.VerifySetID(ID, "-1")
-            Dim cmdSQL As New SqlClient.SqlCommand("UPDATE GLOBAL_SuplierDownConfiguration SET XmlConfig=@Value where SET_ID=" & ID, Database.Connection)
+            Core.Setting.Service.VerifySetID(ID, "-1")
+            Dim cmdSQL As New SqlClient.SqlCommand("UPDATE GLOBAL_SuplierDownConfiguration SET XmlConfig=@Value where SET_ID=" & ID, Core.NETCore.Database.Connection)
             ' Nothing is stored as an empty string, never as NULL.
             cmdSQL.Parameters.AddWithValue("@Value", If(Value, ""))
             cmdSQL.ExecuteNonQuery()
-            Database.Close(cmdSQL)
+            Core.NETCore.Database.Close(cmdSQL)
         End Set
     End Property
 
     Public Shared Property XML_ConfigurationMappings(ByVal ID As Integer) As String
         Get
-            Dim cmdSQLr As New SqlClient.SqlCommand("SELECT XML_Configuration from GLOBAL_SuplierDownConfiguration with (nolock) where SET_ID=" & ID, Database.Connection)
+            Dim cmdSQLr As New SqlClient.SqlCommand("SELECT XML_Configuration from GLOBAL_SuplierDownConfiguration with (nolock) where SET_ID=" & ID, Core.NETCore.Database.Connection)
             Dim ReturnValue As String = cmdSQLr.ExecuteScalar & ""
-            Database.Close(cmdSQLr)
+            Core.NETCore.Database.Close(cmdSQLr)
             Return ReturnValue
         End Get
         Set(ByVal Value As String)
-            Setting.Service.VerifySetID(ID, "-1")
-            Dim cmdSQL As New SqlClient.SqlCommand("UPDATE GLOBAL_SuplierDownConfiguration SET XML_Configuration=@Value where SET_ID=" & ID, Database.Connection)
+            Core.Setting.Service.VerifySetID(ID, "-1")
+            Dim cmdSQL As New SqlClient.SqlCommand("UPDATE GLOBAL_SuplierDownConfiguration SET XML_Configuration=@Value where SET_ID=" & ID, Core.NETCore.Database.Connection)
             cmdSQL.Parameters.AddWithValue("@Value", If(Value, ""))
             cmdSQL.ExecuteNonQuery()
-            Database.Close(cmdSQL)
+            Core.NETCore.Database.Close(cmdSQL)
         End Set
     End Property
 
@@ -139,13 +139,13 @@ Public Class frmDodavatelSelection
     ''' </summary>
     Function RunImport(ByVal config As Configuration) As Boolean
         'Stazeni souboru ze zdrojove FTP
-        Dim local2 As Communication.FTP.Ftpclient
+        Dim local2 As Core.NETCore.Communication.FTP.Ftpclient
         Dim LocalPathFileDir As String
         Dim LocalPathToSQLDir As String
         Dim Filename As String
         Dim SecureCounter As Integer = 1
-        Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "***********************************************************************")
-        Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Zahájení importu Fabrikam")
+        Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "***********************************************************************")
+        Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Zahájení importu Fabrikam")
 
         'Vytvoreni slozek pro stahnut a rozbaleni archivu
         Filename = System.IO.Path.GetFileName(config.DwnFileStock)
@@ -156,29 +156,29 @@ Public Class frmDodavatelSelection
         Try
             System.IO.Directory.CreateDirectory(LocalPathFileDir)
             If Not (System.IO.Directory.Exists(LocalPathFileDir)) Then
-                Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při vytváření dočasné složky pro stažení dat")
+                Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při vytváření dočasné složky pro stažení dat")
                 RunImport = False
                 GoTo KONEC
             End If
         Catch ex As Exception
-            Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při vytváření dočasné složky pro stažení dat :" & ex.ToString)
+            Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při vytváření dočasné složky pro stažení dat :" & ex.ToString)
             RunImport = False
             GoTo KONEC
         End Try
 
         ' První pokus o staženi přípojení
-        Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Stahování souboru z FTP")
-        local2 = New Communication.FTP.Ftpclient
+        Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Stahování souboru z FTP")
+        local2 = New Core.NETCore.Communication.FTP.Ftpclient
         Try
             If Not local2.ConnectToServer(config.FTPServer, 21, 0, config.FTPLogin, config.FTPpassword) Then
-                Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při připojení k FTP")
+                Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při připojení k FTP")
                 RunImport = False
                 local2.CloseConnection()
                 GoTo KONEC
             End If
         Catch ex As Exception
             local2.CloseConnection()
-            Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při připojení k FTP : " & ex.ToString)
+            Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při připojení k FTP : " & ex.ToString)
             RunImport = False
             GoTo KONEC
         End Try
@@ -189,15 +189,15 @@ Public Class frmDodavatelSelection
             ' including the one made after the counter reaches 5. The body runs at most four
             ' times, and each pass logs, reconnects and counts one attempt.
             While Not local2.GetFile(LocalPathFileDir, config.DwnFileStock) And Not SecureCounter = 5
-                Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při stahování souboru z FTP pokus o stažení souboru č." & SecureCounter)
+                Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při stahování souboru z FTP pokus o stažení souboru č." & SecureCounter)
                 local2.CloseConnection()
-                Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Pokus o nové připojení k FTP č." & SecureCounter)
+                Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Pokus o nové připojení k FTP č." & SecureCounter)
                 If Not local2.ConnectToServer(config.FTPServer, 21, 0, config.FTPLogin, config.FTPpassword) Then
-                    Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při připojení k FTP č." & SecureCounter)
+                    Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při připojení k FTP č." & SecureCounter)
                     ' A failed reconnect skips the five-second wait but still uses up one attempt.
                     GoTo ZMENACITACE
                 Else
-                    Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Pokus o připojení k FTP č." & SecureCounter & " uspěšný. ")
+                    Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Pokus o připojení k FTP č." & SecureCounter & " uspěšný. ")
                     ' Waits after a successful reconnect before GetFile is tried again in the loop
                     ' condition.
                     System.Threading.Thread.Sleep(5000)
@@ -211,37 +211,37 @@ ZMENACITACE:
             If SecureCounter = 5 Then
                 local2.CloseConnection()
                 RunImport = False
-                Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při stahování souboru z FTP")
+                Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při stahování souboru z FTP")
                 GoTo KONEC
             End If
         Catch ex As Exception
             RunImport = False
             local2.CloseConnection()
-            Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba při stahování souboru z FTP : " & ex.ToString)
+            Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba při stahování souboru z FTP : " & ex.ToString)
             GoTo KONEC
         End Try
-        Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Soubor stažen z FTP")
+        Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Soubor stažen z FTP")
 
         Try
             ' This connects again after the download. A failure here ends the import through KONEC
             ' even though the file is already in the download folder.
             If Not local2.ConnectToServer(config.FTPServer, 21, 0, config.FTPLogin, config.FTPpassword) Then
-                Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při připojení k FTP")
+                Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při připojení k FTP")
                 RunImport = False
                 local2.CloseConnection()
                 GoTo KONEC
             End If
         Catch ex As Exception
             local2.CloseConnection()
-            Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při připojení k FTP : " & ex.ToString)
+            Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: chyba při připojení k FTP : " & ex.ToString)
             RunImport = False
             GoTo KONEC
         End Try
-        Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Soubor stažen z FTP")
+        Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Soubor stažen z FTP")
         ' Dekomprese ZIP souboru se zdrojovymi daty
         If config.IsDwnFileStockInComp Then
             Try
-                Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Dekomprese souboru metodou ZIP zahájena")
+                Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Dekomprese souboru metodou ZIP zahájena")
                 Dim zip As New Chilkat.Zip()
                 zip.UnlockComponent("YOUR_CHILKAT_UNLOCK_CODE")
                 zip.OpenZip(LocalPathFileDir & "\" & config.DwnFileStock)
@@ -254,13 +254,13 @@ ZMENACITACE:
                 ' stock list.
                 If lNumExtracted <= 0 Then
                     RunImport = False
-                    Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: Dekomprese souboru zip se nezdařila. Extrahováno 0 souborů.")
+                    Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: Dekomprese souboru zip se nezdařila. Extrahováno 0 souborů.")
                     GoTo KONEC
                 End If
-                Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Dekomprese souboru metodou ZIP dokončena")
+                Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Dekomprese souboru metodou ZIP dokončena")
             Catch ex As Exception
                 RunImport = False
-                Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: Dekomprese souboru zip se nezdařila : " & ex.ToString)
+                Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: Dekomprese souboru zip se nezdařila : " & ex.ToString)
                 GoTo KONEC
             End Try
         End If
@@ -319,26 +319,26 @@ ZMENACITACE:
         Catch ex As Exception
             ' A failure while reading or inserting is only logged. RunImport is not set, and the
             ' completion message and UpdateItems_ProduktIDs below still run.
-            Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Došlo k chybě při finálním importu: " & ex.ToString)
+            Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Došlo k chybě při finálním importu: " & ex.ToString)
         End Try
-        Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Import stavu skladu do databaze dokončen (" & Format(Now, "dd.MM.yyyy HH:mm:ss") & ")")
+        Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Import stavu skladu do databaze dokončen (" & Format(Now, "dd.MM.yyyy HH:mm:ss") & ")")
 
         'Probehne update prirazeni produktu do tabulky pro stav skladu
-        Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Zahájení procedury Core.NETCore.Partneri.Dodavatel.StavySkladu.UpdateItems_ProduktIDs")
+        Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Zahájení procedury Core.NETCore.Partneri.Dodavatel.StavySkladu.UpdateItems_ProduktIDs")
         Core.NETCore.Partneri.Dodavatel.StavySkladu.UpdateItems_ProduktIDs(CInt(config.IDPartnera))
-        Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Ukončení procedury Core.NETCore.Partneri.Dodavatel.StavySkladu.UpdateItems_ProduktIDs")
+        Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Ukončení procedury Core.NETCore.Partneri.Dodavatel.StavySkladu.UpdateItems_ProduktIDs")
 
 ' Every exit path, whether success or failure, ends here so the download folder is deleted.
 KONEC:
         Threading.Thread.Sleep(5000)
         Try
             System.IO.Directory.Delete(LocalPathFileDir, True)
-            Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Provedeno odstranění dočasné pracovní složky Download")
+            Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Provedeno odstranění dočasné pracovní složky Download")
         Catch ex As Exception
-            Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Nezdařilo se odstranění dočasné pracovní složky Download : " & ex.ToString)
+            Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Nezdařilo se odstranění dočasné pracovní složky Download : " & ex.ToString)
         End Try
-        Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "Úloha dokončena")
-        Events.UI.AddEvent(Events.Enums.EventsPrivate.Obecna, "***********************************************************************")
+        Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Úloha dokončena")
+        Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "***********************************************************************")
     End Function
 
 
@@ -414,11 +414,11 @@ KONEC:
 
     Private Function SaveConfiguration(ByVal saveAS As Boolean)
         Dim cmdSQL As New SqlClient.SqlCommand
-        cmdSQL.Connection = Database.Connection
+        cmdSQL.Connection = Core.NETCore.Database.Connection
         If saveAS Then
             ' The ID is taken before the name is asked for, so cancelling the dialog leaves that
             ' ID unused.
-            Dim newID As Integer = Database.NewID("GLOBAL_SuplierDownConfiguration")
+            Dim newID As Integer = Core.NETCore.Database.NewID("GLOBAL_SuplierDownConfiguration")
             Dim newValue As String = InputBox("Název profilu")
             ' The Integer length converts to Boolean, so an empty name writes nothing. InputBox
             ' returns an empty string when the dialog is cancelled.
@@ -435,7 +435,7 @@ KONEC:
                 cmdSQL.Parameters.AddWithValue("@Name", newValue)
                 cmdSQL.Parameters.AddWithValue("@XMLConfig", Me.ActiveConfig.SaveToXML)
                 cmdSQL.Parameters.AddWithValue("@XmlConfigMapings", Me.ActiveConfigMappings.SaveToXML)
-                cmdSQL.Connection = Database.Connection
+                cmdSQL.Connection = Core.NETCore.Database.Connection
                 cmdSQL.ExecuteNonQuery()
             End If
 
@@ -795,7 +795,7 @@ KONEC:
 
                 End If
             Catch ex As Exception
-                ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
             End Try
         End Function
 
@@ -942,7 +942,7 @@ KONEC:
                     End Try
                 End If
             Catch ex As Exception
-                ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
             End Try
         End Function
 

@@ -96,5 +96,9 @@ Partial Public Class UI
     End Function
 #End Region
 
+    ''' <summary>Udalost uvnitr tohoto klienta s textem (UIPrivate.AddEvent), napr. prubeh importu dodavatele (008).</summary>
+    Public Shared Overloads Sub AddEvent(ByVal IDEvent As Enums.EventsPrivate, ByVal EventText As String)
+        UIPrivate.AddEvent(IDEvent, EventText)
+    End Sub
 End Class
 End Namespace

@@ -84,7 +84,10 @@ Public Class LocalProcess
     ''' Zada zruseni; DoWork je ma sledovat pres CancelPending.
     ''' </summary>
     Public Sub Cancel()
-        If AllowCancel AndAlso bw.IsBusy Then bw.CancelAsync()
+        If AllowCancel AndAlso bw.IsBusy Then
+            bw.CancelAsync()
+            RaiseEvent CancelationPendig()
+        End If
     End Sub
 
     Public Sub Dispose()
@@ -132,5 +135,7 @@ Public Class LocalProcess
         RaiseEvent ProcessStateChanged(Me)
     End Sub
 
+    ''' <summary>Zruseni bylo zadano (Cancel), proces jeste bezi.</summary>
+    Public Event CancelationPendig()
 End Class
 End Namespace
