@@ -93,4 +93,5 @@ Public Enum SearchOptions
     adGeneral = Contains
     ' Autorizace uvolneni (020 dpReleaseAuthorizeForm): rozsah datumu, hleda jako DateRange.
     Date_From_To = StartWith
+    StartsWith = StartWith
 End Enum
