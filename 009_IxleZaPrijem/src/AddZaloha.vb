@@ -17,7 +17,7 @@ Public Class AddZaloha
     ''' <summary>
     ''' IDDodavatel limits the document picker to that contact. Nacist runs before Loaded is set.
     ''' </summary>
-    Public Sub New(ByVal ID As Integer, ByVal IDDoklad As Integer, ByVal IDDodavatel As Integer, ByVal AddNewMode As Boolean, IsReadOnly As Boolean)
+    Public Sub New(ByVal ID As Integer, ByVal IDDoklad As Integer, ByVal IDDodavatel As Integer, ByVal AddNewMode As Boolean, Optional IsReadOnly As Boolean = False)
         MyBase.New()
 
         'Tato metoda se vyžaduje pro podporu Návrháře formulářů systému Windows

@@ -40,7 +40,6 @@ Partial Public Class DodaciList
     'Identifikace
 
     'Pothced
-    Private iID_Mena_Cizi As Integer
 
 
 

@@ -1,4 +1,4 @@
-Imports Core.SQL
+Imports Core.NETCore.Database
 Imports Core.Base
 Imports Core.Base.df
 Imports Core.Admin
@@ -91,7 +91,7 @@ Partial Public Class Doklad
                 DT_DPH.Value = rdr("Datum_Prijeti")
                 TxtVarSymbol.Text = Trim(rdr("VariabilniSymbol") & "")
 
-                Partneri.UI.FillListOfPaymentOptions(CboFormaUhrady, Val(rdr("ID_FormaUhrady") & ""), Payments.Enums.PaymentTypes.Doklad, -1, "")
+                Core.NETCore.Partneri.UI.FillListOfPaymentOptions(CboFormaUhrady, Val(rdr("ID_FormaUhrady") & ""), Payments.Enums.PaymentTypes.Doklad, -1, "")
 
                 ' Kurzy
                 iID_Mena = Val(rdr("ID_Mena") & "")
@@ -331,7 +331,7 @@ Partial Public Class Doklad
         Try
 
             '' Adresy
-            Partneri.UI.FillListOfPartnerEmployee(CboVyrizuje, IDKontakt, -1, True)
+            Core.NETCore.Partneri.UI.FillListOfPartnerEmployee(CboVyrizuje, IDKontakt, -1, True)
 
             Set_Tlacitka()
 

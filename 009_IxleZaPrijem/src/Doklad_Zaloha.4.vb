@@ -1,5 +1,5 @@
-Imports IxleZa.Core.NETCore
-Imports IxleZa.Core.NETCore.UI
+Imports Core.NETCore
+Imports Core.NETCore.UI
 Imports System.ComponentModel
 
 Partial Public Class Doklad_Zaloha

@@ -50,16 +50,16 @@ Public Class FS_Prejimka_CarKod
         Select Case Druh_Prijateho
             Case Doklady.Vydane.Enums.Druhy.FakturaPrijata
                 AxCaption1.Caption = Translator.LocalizedString(1253) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad)
-                AxCaption1.Description = Translator.LocalizedString(1253) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad) & " " & Translator.LocalizedString(1254) & " " & Partneri.Partner.Nazev(IDKontakt)
+                AxCaption1.Description = Translator.LocalizedString(1253) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad) & " " & Translator.LocalizedString(1254) & " " & Core.NETCore.Partneri.Partner.Nazev(IDKontakt)
             Case Doklady.Vydane.Enums.Druhy.FakturaZalohova
                 AxCaption1.Caption = Translator.LocalizedString(1255) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad)
-                AxCaption1.Description = Translator.LocalizedString(1255) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad) & " " & Translator.LocalizedString(1254) & " " & Partneri.Partner.Nazev(IDKontakt)
+                AxCaption1.Description = Translator.LocalizedString(1255) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad) & " " & Translator.LocalizedString(1254) & " " & Core.NETCore.Partneri.Partner.Nazev(IDKontakt)
             Case Doklady.Vydane.Enums.Druhy.FakturaOstatni
                 AxCaption1.Caption = Translator.LocalizedString(1256) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad)
-                AxCaption1.Description = Translator.LocalizedString(1256) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad) & " " & Translator.LocalizedString(1254) & " " & Partneri.Partner.Nazev(IDKontakt)
+                AxCaption1.Description = Translator.LocalizedString(1256) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad) & " " & Translator.LocalizedString(1254) & " " & Core.NETCore.Partneri.Partner.Nazev(IDKontakt)
             Case Doklady.Vydane.Enums.Druhy.DodaciList
                 AxCaption1.Caption = Translator.LocalizedString(1257) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad)
-                AxCaption1.Description = Translator.LocalizedString(1257) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad) & " " & Translator.LocalizedString(1254) & " " & Partneri.Partner.Nazev(IDKontakt)
+                AxCaption1.Description = Translator.LocalizedString(1257) & " " & Doklady.Prijate.Doklad.CisloInterni(IDDoklad) & " " & Translator.LocalizedString(1254) & " " & Core.NETCore.Partneri.Partner.Nazev(IDKontakt)
 
         End Select
 
@@ -155,7 +155,7 @@ Public Class FS_Prejimka_CarKod
         If Loaded = False Then Exit Sub
         If Asc(e.KeyChar) = 13 Then
             'Upravíme kód dle nastavení v partnerech
-            TxtCarKod.Text = Partneri.BarCodes.UpravitKod(TxtCarKod.Text, iIDKontakt)
+            TxtCarKod.Text = Core.NETCore.Partneri.Dodavatel.Dodavatel.BarCodes.UpravitKod(TxtCarKod.Text, iIDKontakt)
             ' Marks the code as done, so the next keystroke starts a new code.
             ReadyToNextInput = True
             GetCodeInfo(TxtCarKod.Text, "")
@@ -167,7 +167,7 @@ Public Class FS_Prejimka_CarKod
     Private Sub BtnHledatBarCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHledatBarCode.Click
         If Loaded = False Then Exit Sub
         'Upravíme kód dle nastavení v partnerech
-        TxtCarKod.Text = Partneri.BarCodes.UpravitKod(TxtCarKod.Text, iIDKontakt)
+        TxtCarKod.Text = Core.NETCore.Partneri.Dodavatel.Dodavatel.BarCodes.UpravitKod(TxtCarKod.Text, iIDKontakt)
         ReadyToNextInput = True
         GetCodeInfo(TxtCarKod.Text, "")
 
@@ -213,19 +213,19 @@ Public Class FS_Prejimka_CarKod
 
         Try
 
-            Dim MyMinicross As Partneri.Minicross.Minicross = Nothing
+            Dim MyMinicross As Core.NETCore.Partneri.Minicross.Minicross = Nothing
 
             If Len(BarCode) > 2 Then
-                MyMinicross = Partneri.Minicross.GetSupplierCodeByBarCode(BarCode, iIDKontakt)
+                MyMinicross = Core.NETCore.Partneri.Minicross.GetSupplierCodeByBarCode(BarCode, iIDKontakt)
             End If
 
-            If Len(SupplierCode) > 2 Then MyMinicross = Partneri.Minicross.GetSupplierCodeDetailsBySupplierCode(SupplierCode, iIDKontakt)
+            If Len(SupplierCode) > 2 Then MyMinicross = Core.NETCore.Partneri.Minicross.GetSupplierCodeDetailsBySupplierCode(SupplierCode, iIDKontakt)
             ' The barcode has no direct cross entry (IDSkupina -1). The product group is then
             ' resolved from the barcode, and the supplier code mapped to that group is taken
             ' instead.
             If Len(BarCode) > 2 And MyMinicross.IDSkupina = -1 Then
                 'Try to sek ske kod Nesedel
-                MyMinicross = Partneri.Minicross.GetSupplierCodeFromIDSkupina(Produkty.Skupina.GetIDForBarCode(BarCode), iIDKontakt)
+                MyMinicross = Core.NETCore.Partneri.Minicross.GetSupplierCodeFromIDSkupina(Produkty.Skupina.GetIDForBarCode(BarCode), iIDKontakt)
             End If
 
             TxtCiziKod.Text = MyMinicross.CiziKod & " - " & MyMinicross.CiziNazev
@@ -548,7 +548,7 @@ Ulozeno:
                     ObsahStitku.KodSkupiny = Produkty.Skupina.KodSkupiny(IDSkupina)
                     ObsahStitku.Znacka = Produkty.Skupina.Znacka(IDSkupina)
                     ObsahStitku.KodProduktu = Produkty.Produkt.KodProduktu(IDProdukt)
-                    ObsahStitku.KodProduktuDodavatel = Partneri.Partner.ZkratkaDodavatele(iIDSklad)
+                    ObsahStitku.KodProduktuDodavatel = Core.NETCore.Partneri.Partner.ZkratkaDodavatele(iIDSklad)
                     ObsahStitku.BarCode = ObsahStitku.KodProduktu
 
                     ObsahStitku.BarCodeText = ObsahStitku.KodProduktu
@@ -680,7 +680,7 @@ Ulozeno:
     End Sub
 
     Private Sub BtnObchodni_Dodavatel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnObchodni_Dodavatel.Click
-        Partneri.Partner.GetNew.ShowSetting_Supplier(iIDKontakt, Partneri.UI.SupllierSection.DefaultPriceEntry)
+        Core.NETCore.Partneri.Partner.GetNew.ShowSetting_Supplier(iIDKontakt, Core.NETCore.Partneri.UI.SupllierSection.DefaultPriceEntry)
     End Sub
 
     Private Sub nmMnozstvi_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nmMnozstvi.ValueChanged

@@ -393,7 +393,7 @@ Public Class ImportGALLENEX
                         ' bVEuro is True when the partner's country is outside the ALR region.
                         Dim bVEuro As Boolean = IIf(WorldRegions.Region.Region(Partner.Country(iIDPartner).IDCountry).IDRegion <> WorldRegions.Region.Regions.ALR, True, False)
 
-                        IdNewDoklad = Doklad.Create(mdCurrent.GetCurrentSessionInfo, Druhy.DodaciList, _
+                        IdNewDoklad = Prijate.Doklad.Create(mdCurrent.GetCurrentSessionInfo, Druhy.DodaciList, _
                             iIDPartner, Partner.IDProstrednik(iIDPartner), CInt(CboStredisko.SelectedItem.DataValue), item.CisloDodacihoListu, _
                             item.Datum, Now, Now, Now, bVEuro, ChkBezDPH.Checked, _
                             False, Now.Year, Now.Month, IDCurrencyBank, CDbl(nm_Kurz.Value), CDbl(nm_KurzDPH.Value))
@@ -448,7 +448,7 @@ Public Class ImportGALLENEX
 
                                 txtResult.AppendText("Import položky : č. " & CStr(iRowCount) & " " & itm.StiCode & IIf(iIDSkupina = -1, " Položka nenalezena v převodníku MiniCROSS", "") & vbCrLf)
 
-                                Doklad.CreateItem(mdCurrent.GetCurrentSessionInfo, IdNewDoklad, _
+                                Prijate.Doklad.CreateItem(mdCurrent.GetCurrentSessionInfo, IdNewDoklad, _
                                                   Prijate.Enums.TypZobrazeniPolozek.SkupinyAPolozky, ChkBezDPH.Checked, CDbl(nm_Kurz.Value), _
                                                   Qty, CStr(iIDSkupina), itm.StiCode, itm.StiName, _
                                                   "", Price, PriceTotal, _
@@ -463,7 +463,7 @@ Public Class ImportGALLENEX
 
                             ' Runs once after all items are added, so the document amounts reflect
                             ' every item.
-                            Doklad.PrepocetCastek(IdNewDoklad)
+                            Prijate.Doklad.PrepocetCastek(IdNewDoklad)
 
                             ' Only documents actually created are listed in IDs.
                             iIDs.Add(IdNewDoklad)

@@ -40,14 +40,14 @@ Public Class ImportSelbenix
             ImportDone = False
 
             If iIDPartner > 0 Then
-                Dim DodIDMena As Integer = Partneri.Partner.IDCurrency(iIDPartner)
+                Dim DodIDMena As Integer = Core.NETCore.Partneri.Partner.IDCurrency(iIDPartner)
 
-                If Partneri.Partner.Region(iIDPartner).IDRegion = WorldRegions.Region.Regions.CZ Then
+                If Core.NETCore.Partneri.Partner.Region(iIDPartner).IDRegion = WorldRegions.Region.Regions.CZ Then
                     ' Loaded is False while the currency list fills, so CboMena1_ValueChanged does
                     ' not fetch rates halfway through the fill; GetKurzy is called once
                     ' afterwards.
                     Loaded = False
-                    Ciselniky.Ciselnik.FillList(19, Me.CboMena1, 2, DodIDMena, True, " ")
+                    NETCore.Ciselniky.Ciselnik.FillList(19, Me.CboMena1, 2, DodIDMena, True, " ")
                     Loaded = True
                     ' For a partner in the CZ region the document is always with VAT, and the user
                     ' cannot change that.
@@ -57,11 +57,11 @@ Public Class ImportSelbenix
 
                 Else
                     Loaded = False
-                    Ciselniky.Ciselnik.FillList(19, Me.CboMena1, 2, DodIDMena, True, " ")
+                    NETCore.Ciselniky.Ciselnik.FillList(19, Me.CboMena1, 2, DodIDMena, True, " ")
                     Loaded = True
                     ' Outside CZ the checkbox follows the partner's VAT payer flag and the user
                     ' may override it.
-                    If Partneri.Partner.PlatceDPH(iIDPartner) = True Then
+                    If Core.NETCore.Partneri.Partner.PlatceDPH(iIDPartner) = True Then
                         ChkBezDPH.Checked = True
                         ChkBezDPH.Enabled = True
 
@@ -475,7 +475,7 @@ Public Class ImportSelbenix
                     ' Checked again at import time, because a matching document may have been
                     ' recorded after the file was loaded.
                     If Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.PrijataFaktura, iIDPartner, objorder.CisloFaktury) = False Then
-                        txtResult.AppendText("Nalezena vazba na dodavatele : " & Partneri.Partner.Nazev(iIDPartner) & vbCrLf)
+                        txtResult.AppendText("Nalezena vazba na dodavatele : " & Core.NETCore.Partneri.Partner.Nazev(iIDPartner) & vbCrLf)
 
                         Dim IDMenaPartner As Integer = WorldRegions.Currency.Currency.ID
 
@@ -485,12 +485,12 @@ Public Class ImportSelbenix
 
                         ' Reverse charge applies whenever the partner's country is outside the CZ
                         ' region.
-                        Dim ReversedCharge As Boolean = IIf(WorldRegions.Region.Region(Partneri.Partner.Country(iIDPartner).IDCountry).IDRegion <> WorldRegions.Region.Regions.CZ, True, False)
+                        Dim ReversedCharge As Boolean = IIf(WorldRegions.Region.Region(Core.NETCore.Partneri.Partner.Country(iIDPartner).IDCountry).IDRegion <> WorldRegions.Region.Regions.CZ, True, False)
 
                         ' Issue, posting and tax dates are set to now, and the accounting period
                         ' is the current year and month; only the document date comes from the
                         ' file.
-                        iIDdokladu = Doklady.Prijate.Doklad.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo, Doklady.Vydane.Enums.Druhy.PrijataFaktura, iIDPartner, Partneri.Partner.IDProstrednik(iIDPartner), CboStredisko.SelectedItem.DataValue, objorder.CisloFaktury, objorder.Datum, Now, Now, Now, ReversedCharge, ChkBezDPH.Checked, False, Now.Year, Now.Month, IDMenaDokladu, nm_Kurz.Value, nm_KurzDPH.Value)
+                        iIDdokladu = Doklady.Prijate.Doklad.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo, Doklady.Vydane.Enums.Druhy.PrijataFaktura, iIDPartner, Core.NETCore.Partneri.Partner.IDProstrednik(iIDPartner), CboStredisko.SelectedItem.DataValue, objorder.CisloFaktury, objorder.Datum, Now, Now, Now, ReversedCharge, ChkBezDPH.Checked, False, Now.Year, Now.Month, IDMenaDokladu, nm_Kurz.Value, nm_KurzDPH.Value)
                         If iIDdokladu > -1 Then
 
                             Dim iorder As Integer = 1
@@ -498,8 +498,8 @@ Public Class ImportSelbenix
                             Dim cenaSDPHKurz As Double = 0
                             Dim cenaSdph As Double = 0
 
-                            Dim Prefix As Boolean = Partneri.Dodavatel.Dodavatel.UsePrefixResolution(iIDPartner)
-                            Dim Brand As Boolean = Partneri.Dodavatel.Dodavatel.UseBrandResolution(iIDPartner)
+                            Dim Prefix As Boolean = Core.NETCore.Partneri.Dodavatel.Dodavatel.UsePrefixResolution(iIDPartner)
+                            Dim Brand As Boolean = Core.NETCore.Partneri.Dodavatel.Dodavatel.UseBrandResolution(iIDPartner)
                             For Each Polozka As PolozkaFaktury In objorder.Items
 
                                 Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress(objorder.Items.Count, iorder, "Probíhá import položky dokladu ...")

@@ -36,7 +36,7 @@ Partial Public Class Import_CarKod
 
                 ' The code is normalised for this supplier and shown, and the buffer is
                 ' emptied so the next scan starts fresh.
-                Me.TxtCarKod.Text = BarCodes.UpravitKod(iStr, iIDKontakt)
+                Me.TxtCarKod.Text = Dodavatel.Dodavatel.BarCodes.UpravitKod(iStr, iIDKontakt)
                 iStr = ""
                 ' The reset comes before the lookup so that, if the lookup throws, -1 stays
                 ' and saving remains blocked.
@@ -129,7 +129,7 @@ Partial Public Class Import_CarKod
     End Sub
 
     Private Sub BtnObchodni_Dodavatel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnObchodni_Dodavatel.Click
-        Partner.GetNew.ShowSetting_Supplier(iIDKontakt, Partneri.UI.SupllierSection.ObchodniPodminky)
+        Partner.GetNew.ShowSetting_Supplier(iIDKontakt, Core.NETCore.Partneri.UI.SupllierSection.ObchodniPodminky)
     End Sub
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click

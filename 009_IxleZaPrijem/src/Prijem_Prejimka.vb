@@ -799,7 +799,7 @@ SELECT       DOKLADY_Prejimka.ID,
                                     Dim PocetKs_Str As String = ""
                                     ' The unit text is "Q. 1" followed by the group's base
                                     ' unit name from the unit code list.
-                                    Obsah.Jednotky = "Q. 1" & Ciselniky.Ciselnik.GetItem(Produkty.Skupina.MernaJednotka_Zakladni(Grd.Selected.Rows(i).Cells("ID_Produkt").Value), Enums.EnumTypCiselniku.tcMerneJednotky)
+                                    Obsah.Jednotky = "Q. 1" & NETCore.Ciselniky.Ciselnik.GetItem(Produkty.Skupina.MernaJednotka_Zakladni(Grd.Selected.Rows(i).Cells("ID_Produkt").Value), Enums.EnumTypCiselniku.tcMerneJednotky)
                                     IDProdukt = Produkty.Produkt.IDSkupina(Grd.Selected.Rows(i).Cells("ID_Produkt").Value)
                                     Dim IDProduktZbozi As Integer = Produkty.Produkt.GetID(IDProdukt, iIDDodavatel, True)
                                     ' When the product code is not a 10-character code
@@ -817,7 +817,7 @@ SELECT       DOKLADY_Prejimka.ID,
                                     Obsah.KodSkupiny = Produkty.Skupina.KodSkupiny(IDProdukt)
                                     Obsah.Znacka = Produkty.Skupina.Znacka(IDProdukt)
                                     Obsah.KodProduktu = Produkty.Produkt.KodProduktu(IDProduktZbozi)
-                                    Obsah.KodProduktuDodavatel = Partneri.Partner.ZkratkaDodavatele(iIDDodavatel)
+                                    Obsah.KodProduktuDodavatel = Core.NETCore.Partneri.Partner.ZkratkaDodavatele(iIDDodavatel)
                                     Obsah.BarCode = Obsah.KodProduktu
                                     Obsah.BarCodeText = Obsah.KodProduktu
                                     Obsah.Nazev = Produkty.Skupina.Nazev(IDProdukt, False, False)
@@ -830,7 +830,7 @@ SELECT       DOKLADY_Prejimka.ID,
                                     ' The supplier setting decides whether the foreign code is
                                     ' printed. It is dropped when it equals the group code
                                     ' after trimming, so the same code is not printed twice.
-                                    If Partneri.Partner.TisknoutCiziKodNaSkladovyStitek(iIDDodavatel) = True Then
+                                    If Core.NETCore.Partneri.Partner.TisknoutCiziKodNaSkladovyStitek(iIDDodavatel) = True Then
                                         Obsah.KodCizi = Grd.Selected.Rows(i).Cells("Cizi_Kod").Value
                                     Else
                                         Obsah.KodCizi = ""
@@ -863,7 +863,7 @@ SELECT       DOKLADY_Prejimka.ID,
 
                                 Else
                                     PrinterName = Setting.SettingForPrint.DocumentSetting(IDReport).Printer
-                                    Dim Vysledek As Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(IDReport)
+                                    Dim Vysledek As [Shared].Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(IDReport)
                                     Dim PocetKs_Str As String = ""
 
                                     Select Case PocetKopii
@@ -896,7 +896,7 @@ SELECT       DOKLADY_Prejimka.ID,
                         If Grd.Selected.Rows.Count > 0 Then
                             Dim i, IDReport As Integer : i = 0 : IDReport = -1
                             Dim PrinterName = ""
-                            Dim TiskStitekForm As New TiskStitek()
+                            Dim TiskStitekForm As New Prevod.TiskStitek()
                             ' Cancelling this dialog stops the job even though the count was
                             ' already confirmed.
                             If TiskStitekForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -905,7 +905,7 @@ SELECT       DOKLADY_Prejimka.ID,
                             Else
                                 Exit Sub
                             End If
-                            Dim SE As Setting.Structures.PrintDocumentSetting
+                            Dim SE As [Shared].Setting.Structures.PrintDocumentSetting
 
                             ' Document settings are read once for the chosen report. The
                             ' printer comes from the dialog, while quality and paper source

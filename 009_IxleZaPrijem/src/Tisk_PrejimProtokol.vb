@@ -58,7 +58,7 @@ Public Class Tisk_PrejimProtokol
         Try
             ' Any failure here, such as no selected template, is swallowed and leaves the current
             ' copy count and printer unchanged.
-            Dim Setting As Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
+            Dim Setting As Core.[Shared].Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
             nm_Kopie.Value = Setting.Copies
             Set_Printer(Setting.Printer)
         Catch

@@ -70,7 +70,7 @@ Partial Public Class ZavazekMimoIS
                 DT_Splatnost.Value = dr("Datum_Splatnost")
                 DT_ZdanitelnePlneni.Value = dr("Datum_ZdanPlneni")
 
-                Partneri.UI.FillListOfPaymentOptions(CboFormaUhrady, Val(dr("ID_FormaUhrady") & ""), Payments.Enums.PaymentTypes.Prijata, -1, "")
+                Core.NETCore.Partneri.UI.FillListOfPaymentOptions(CboFormaUhrady, Val(dr("ID_FormaUhrady") & ""), Payments.Enums.PaymentTypes.Prijata, -1, "")
 
                 iID_Mena = Val(dr("ID_Mena") & "")
                 iID_Mena_Cizi = Val(dr("ID_Mena_Cizi") & "")
@@ -209,7 +209,7 @@ Partial Public Class ZavazekMimoIS
             UlozitCeny()
 
             'Import informaci u dodavatele
-            Doklady.Prijate.Doklad.ImportInfoDodavatel(CurrentConnection.mdCurrent.GetCurrentSessionInfo, iID, AX_Zakaznik1.IDKontakt, Partneri.Partner.Currency(AX_Zakaznik1.IDKontakt).ID)
+            Doklady.Prijate.Doklad.ImportInfoDodavatel(CurrentConnection.mdCurrent.GetCurrentSessionInfo, iID, AX_Zakaznik1.IDKontakt, Core.NETCore.Partneri.Partner.Currency(AX_Zakaznik1.IDKontakt).ID)
         Catch ex As Exception
             HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally

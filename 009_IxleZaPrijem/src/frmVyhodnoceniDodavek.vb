@@ -97,15 +97,15 @@ Public Class frmVyhodnoceniDodavek
                 ' Day buckets match only within the current calendar month. On the 2nd, a record
                 ' from the last day of the previous month falls into OLD, not "Včera". The group
                 ' keys must match those set in the designer.
-                If Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And Day(rd.Item("Datum")) = Now.Day Then
+                If Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And DateAndTime.Day(rd.Item("Datum")) = Now.Day Then
                     Item.Group = lstObjednavkyOdecet.Groups("1H")
-                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And Day(rd.Item("Datum")) = Now.Day - 1 Then
+                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And DateAndTime.Day(rd.Item("Datum")) = Now.Day - 1 Then
                     Item.Group = lstObjednavkyOdecet.Groups("2H")
-                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And Day(rd.Item("Datum")) = Now.Day - 2 Then
+                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And DateAndTime.Day(rd.Item("Datum")) = Now.Day - 2 Then
                     Item.Group = lstObjednavkyOdecet.Groups("3H")
-                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And Day(rd.Item("Datum")) = Now.Day - 3 Then
+                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And DateAndTime.Day(rd.Item("Datum")) = Now.Day - 3 Then
                     Item.Group = lstObjednavkyOdecet.Groups("4H")
-                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And Day(rd.Item("Datum")) = Now.Day - 4 Then
+                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And DateAndTime.Day(rd.Item("Datum")) = Now.Day - 4 Then
                     Item.Group = lstObjednavkyOdecet.Groups("5H")
                 Else
                     Item.Group = lstObjednavkyOdecet.Groups("OLD")
@@ -203,15 +203,15 @@ Public Class frmVyhodnoceniDodavek
                 Item.SubItems("datum2").Value = Database.cStringDate(rd.Item("Datum_Vytvoreni"), "dd.MM.yyyy HH:mm", "<není>")
                 Item.SubItems("polozky").Value = Val(rd.Item("Pocet") & "")
                 Item.SubItems("cislointerni").Value = rd.Item("Cislo_Interni") & ""
-                If Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And Day(rd.Item("Datum")) = Now.Day Then
+                If Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And DateAndTime.Day(rd.Item("Datum")) = Now.Day Then
                     Item.Group = lstDoklady.Groups("1H")
-                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And Day(rd.Item("Datum")) = Now.Day - 1 Then
+                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And DateAndTime.Day(rd.Item("Datum")) = Now.Day - 1 Then
                     Item.Group = lstDoklady.Groups("2H")
-                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And Day(rd.Item("Datum")) = Now.Day - 2 Then
+                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And DateAndTime.Day(rd.Item("Datum")) = Now.Day - 2 Then
                     Item.Group = lstDoklady.Groups("3H")
-                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And Day(rd.Item("Datum")) = Now.Day - 3 Then
+                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And DateAndTime.Day(rd.Item("Datum")) = Now.Day - 3 Then
                     Item.Group = lstDoklady.Groups("4H")
-                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And Day(rd.Item("Datum")) = Now.Day - 4 Then
+                ElseIf Year(rd.Item("Datum")) = Now.Year And Month(rd.Item("Datum")) = Now.Month And DateAndTime.Day(rd.Item("Datum")) = Now.Day - 4 Then
                     Item.Group = lstDoklady.Groups("5H")
                 Else
                     Item.Group = lstDoklady.Groups("OLD")

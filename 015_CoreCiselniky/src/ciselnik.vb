@@ -66,4 +66,12 @@ Public Class Ciselnik
     Public Enum CoreTableEnum
         SYSTEM_Statni_Seznam = 5
     End Enum
+    ''' <summary>Ciselnik men (a_Ciselnik 19) a jeho zobrazeny sloupec (kod, Val_2), jak je jmenuje import 009 (ImportMotorol).</summary>
+    Public Enum IDTyp
+        CisMena = 19
+    End Enum
+
+    Public Enum TypPolozkyHodnot
+        ID = 2
+    End Enum
 End Class

@@ -10,7 +10,7 @@ Public Class Country
         Get
 
             Dim Command As SqlClient.SqlCommand
-            Command = New SqlClient.SqlCommand("SELECT ID, Val_1 FROM a_Ciselnik with (nolock) WHERE ID=" & IDCountry, Database.Connection)
+            Command = New SqlClient.SqlCommand("SELECT ID, Val_1, Val_2 FROM a_Ciselnik with (nolock) WHERE ID=" & IDCountry, Database.Connection)
 
             Dim ReturnValue As CountryInfo
 
@@ -21,6 +21,7 @@ Public Class Country
                 ReturnValue.IDCountry = CInt(DataReader("ID"))
                 ' Appending "" turns a NULL name into an empty string before trimming.
                 ReturnValue.CountryName = Trim(DataReader("Val_1") & "")
+                ReturnValue.Region.IDRegion = If(Trim(DataReader("Val_2") & "").ToUpper = "CZ", Regions.Tuzemsko, Regions.Other)
             Else
                 ReturnValue.IDCountry = -1
                 ReturnValue.CountryName = ""

@@ -18,6 +18,8 @@ Namespace RALMETECCurrency
     Public Structure CountryInfo
         Public IDCountry As Integer
         Public CountryName As String
+        ''' <summary>Oblast statu: tuzemsko (CZ), jinak ostatni.</summary>
+        Public Region As RegionInfo
     End Structure
 
     Public Structure RegionInfo

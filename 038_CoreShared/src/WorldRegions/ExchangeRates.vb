@@ -82,6 +82,12 @@ Public Class ExchangeRates
         Nakupni = BuyInvoice
         ' Kurz prodeje odberateli vydejky (052 frmZmenaKurzuVydejka).
         IntenalKurzHds = SellInvoice
+        ' Jak je jmenuji okna prijatych dokladu (009).
+        Documents = BuyInvoice
+        Daily = _base
+        usBuy = BuyInvoice
+        BuyRate = BuyInvoice
+        KurzNaNakup = BuyInvoice
     End Enum
 
     ''' <summary>

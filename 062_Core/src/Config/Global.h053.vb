@@ -25,6 +25,34 @@ Partial Public Class [Global]
                 Return Hodnota(100053002, "0") = "1"
             End Get
         End Property
+
+        ''' <summary>Prijaty doklad musi mit variabilni symbol (SET_ID 100009001, 0/1).</summary>
+        Public ReadOnly Property VariableSymbolRequire As Boolean
+            Get
+                Return Hodnota(100009001, "0") = "1"
+            End Get
+        End Property
+
+        ''' <summary>Delka variabilniho symbolu prijateho dokladu je omezena (SET_ID 100009002, 0/1) na VariableSymbolLenghtLimit znaku.</summary>
+        Public ReadOnly Property VariableSymbolLimited As Boolean
+            Get
+                Return Hodnota(100009002, "0") = "1"
+            End Get
+        End Property
+
+        ''' <summary>Nejvetsi delka variabilniho symbolu (SET_ID 100009003, vychozi 10).</summary>
+        Public ReadOnly Property VariableSymbolLenghtLimit As Integer
+            Get
+                Return CInt(Val(Hodnota(100009003, "10")))
+            End Get
+        End Property
+
+        ''' <summary>Import polozek hleda kody dodavatele jen presne (SET_ID 100009004, 0/1).</summary>
+        Public ReadOnly Property CompareCodesExact As Boolean
+            Get
+                Return Hodnota(100009004, "0") = "1"
+            End Get
+        End Property
     End Class
 
     Public Class Orders

@@ -26,6 +26,9 @@ Public Class AX_Doklad
         Vydane_FV = Standard
         ' Jmeno, ktere uklada navrhar 009 (Prijemka).
         Single_Row = Standard
+        ' Jak je jmenuji okna prijatych dokladu (009).
+        Medium = Standard
+        Zalohy = Standard
     End Enum
 
     Friend WithEvents LblDoklad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

@@ -22,5 +22,7 @@ Public Class GrmGetDoklady
         KooperaceDLType = 2048
         SPSType = 4096
         ZavadovyListekType = 8192
+        ' Jak je jmenuji okna prijatych dokladu (009).
+        VystavenNakupDokl = CelyDoklad
     End Enum
 End Class

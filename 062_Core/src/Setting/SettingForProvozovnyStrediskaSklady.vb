@@ -73,6 +73,13 @@ Namespace Setting
             Return Core.Shared.Sidla.Sidlo.AdresaProvozovnyStejnaJakoSidlo(IDProvozovna)
         End Function
 
+        ''' <summary>Po prijmu dokladu na sklad nabidnout prevod chyb v dodavce (radek 90000004 = 1).</summary>
+        Public Shared ReadOnly Property NabizetPrevodChybvDodavce As Boolean
+            Get
+                Return Sklad(90000004) = 1
+            End Get
+        End Property
+
     End Class
 
 End Namespace

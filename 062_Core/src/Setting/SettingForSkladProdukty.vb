@@ -26,6 +26,12 @@ Public Class SettingForSkladProdukty
         Skupiny = 102
         Roztirene = 103
         Dynamicke = 104
+        ' Jak je jmenuji okna prijatych dokladu (009).
+        Pattern = Zakladni
+        Extended = Roztirene
+        Dynamic = Dynamicke
+        PodleSkladoveKarty = Zakladni
+        VolneZadani = JmenoPozice
     End Enum
 
     ''' <summary>Pozice patri kartam (WHCard), nebo skupinam zbozi (WHGroup).</summary>
@@ -40,6 +46,10 @@ Public Class SettingForSkladProdukty
         ''' <summary>Pozice patri skupinam zbozi (008 seznam a karta skupin), jako WHGroup.</summary>
         Product = WHGroup
         ProductLine = WHGroup
+        ' Jak je jmenuji okna prijatych dokladu (009).
+        SkladoveKarty = WHCard
+        SkladoveSkupiny = WHGroup
+        Conditions = WHGroup
     End Enum
 
     ''' <summary>Typ umisteni ve skladu IDSklad (radek 70000001, spolecny vsem skladum).</summary>

@@ -229,5 +229,14 @@ Public Class UniversalController
             NastavSloupec("StavObsahu", ID, value)
         End Set
     End Property
+    ''' <summary>Prijaty doklad je zavazek (vydany pohledavka) mimo IS (DOKLADY.Je_MimoIS).</summary>
+    Public Shared Function JePohledavkaZavazekMimoIS(ByVal ID As Integer) As Boolean
+        Return Val(Hodnota("Je_MimoIS", ID) & "") = 1
+    End Function
+
+    ''' <summary>Sklad dokladu (DOKLADY.ID_Sklad); -1 bez skladu.</summary>
+    Public Shared Function IDSklad(ByVal ID As Integer) As Integer
+        Return CInt(Val(Hodnota("isnull(ID_Sklad,-1)", ID) & ""))
+    End Function
 End Class
 End Namespace

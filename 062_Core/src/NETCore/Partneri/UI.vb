@@ -19,6 +19,9 @@ Partial Public Class UI
         PriceListEP
         NastaveniProCenovePortaly
         Minicross
+        ' Jak je jmenuji okna prejimky a importu carovym kodem (009).
+        DefaultPriceEntry = Ceník
+        ObchodniPodminky = Základní
     End Enum
 
     ''' <summary>Naplni Cbo radky dotazu (ID, text); s Prazdna je prvni polozka -1 s textem Prazdny.</summary>

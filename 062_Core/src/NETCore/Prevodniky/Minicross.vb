@@ -18,11 +18,13 @@ Public Class Minicross
         Public IDSkupina As Integer
         ''' <summary>Kusu v baleni dodavatele (1, kdyz neni uvedeno).</summary>
         Public UnitPerPackage As Double
+        ''' <summary>Nazev, pod nimz polozku vede dodavatel (Cizi_Nazev).</summary>
+        Public NazevPolozkyDodavatele As String
     End Structure
 
     Private Shared Function Nacti(ByVal Where As String, ByVal ParamArray Hodnoty() As Object) As MinicrossItem
         Dim r As New MinicrossItem With {.ID = -1, .IDDodavatel = -1, .IDProdukt = -1, .IDSkupina = -1, .UnitPerPackage = 1}
-        Dim cm As New SqlCommand("SELECT TOP 1 ID, ID_Kontakt, ID_Produkt, Cizi_Kod, Znacka, Prefix, UnitPerPackage FROM SYSTEM_Kontakty_Cross WHERE " & Where & " ORDER BY ID", Database.Connection)
+        Dim cm As New SqlCommand("SELECT TOP 1 ID, ID_Kontakt, ID_Produkt, Cizi_Kod, Cizi_Nazev, Znacka, Prefix, UnitPerPackage FROM SYSTEM_Kontakty_Cross WHERE " & Where & " ORDER BY ID", Database.Connection)
         Dim rd As SqlDataReader = Nothing
         Try
             For i As Integer = 0 To Hodnoty.Length - 1
@@ -35,6 +37,7 @@ Public Class Minicross
                 r.IDDodavatel = CInt(Val(rd("ID_Kontakt") & ""))
                 r.IDProdukt = CInt(Val(rd("ID_Produkt") & ""))
                 r.Kod = rd("Cizi_Kod") & ""
+                r.NazevPolozkyDodavatele = rd("Cizi_Nazev") & ""
                 r.Znacka = rd("Znacka") & ""
                 r.Prefix = rd("Prefix") & ""
                 r.IDSkupina = If(r.IDProdukt > 0, r.IDProdukt, -1)
@@ -150,6 +153,15 @@ Public Class Minicross
             Core.NETCore.Database.Close(rd, cmd)
         End Try
         Return r
+    End Function
+    ''' <summary>Polozka dodavatele s kodem (bez znacky a prefixu), nezaklada se.</summary>
+    Public Shared Function FindItem(ByVal Kod As String, ByVal IDDodavatel As Integer) As MinicrossItem
+        Return FindItem(Kod, IDDodavatel, "", "", False)
+    End Function
+
+    ''' <summary>Polozka dodavatele s kodem, znackou a prefixem, nezaklada se.</summary>
+    Public Shared Function FindItem(ByVal Kod As String, ByVal IDDodavatel As Integer, ByVal Znacka As String, ByVal Prefix As String) As MinicrossItem
+        Return FindItem(Kod, IDDodavatel, Znacka, Prefix, False)
     End Function
 End Class
 End Namespace

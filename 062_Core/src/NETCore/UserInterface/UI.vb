@@ -8,7 +8,7 @@ Public Class UI
     Private Shared iMultitask As MultitaskForm
 
     ''' <summary>Zobrazi okno ulohy s nadpisem, textem a poznamkou.</summary>
-    Public Shared Sub TaskShow(ByVal Owner As Control, ByVal Caption As String, ByVal Text As String, Optional ByVal Note As String = "")
+    Public Shared Sub TaskShow(ByVal Owner As Control, ByVal Caption As String, Optional ByVal Text As String = "", Optional ByVal Note As String = "")
         If iTask Is Nothing OrElse iTask.IsDisposed Then iTask = New TaskForm
         iTask.SetTexts(Caption, Text, Note)
         If Not iTask.Visible Then iTask.Show(If(Owner Is Nothing, Nothing, Owner.FindForm))

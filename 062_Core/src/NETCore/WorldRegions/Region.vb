@@ -20,6 +20,10 @@ Public Class Region
         EU = 2
         Evropa = 2
         SR = SK
+        ' Jak je jmenuji okna prijatych dokladu (009).
+        Domestic = CZ
+        ALR = CZ
+        regUnknown = _NA
     End Enum
 
     ''' <summary>Oblast statu IDStat: tuzemsko, je-li to stat firmy (CZ), jinak ostatni.</summary>

@@ -14,6 +14,10 @@ Public Enum RefferencePriceLevel
     SkupinovaCena = GroupLevel1
     ' Pravidlo referencni ceny skupiny pro polozku vydejky (052 Forms.Vydejky.Add_Polozka_Zbozi), jako prvni uroven.
     SkupinovyPodnikovy = GroupLevel1
+    ' Jak je jmenuji okna prijatych dokladu (009).
+    RC1 = 1
+    RC2 = 2
+    VelkoobchodBezDPH = 1
 End Enum
 
 ''' <summary>
@@ -50,5 +54,7 @@ Public Enum UpdatePriceCondition
   NewBigger = 2
   NewSmaller = 3
   NullOnly = 9
+    ' Jak je jmenuji okna prijatych dokladu (009).
+    Produktove = All
 End Enum
 End Namespace

@@ -67,5 +67,10 @@ Public Enum AttachDocType
     Typy_Sluzeb = 15
     ''' <summary>Prilohy prijateho dokladu (seznam prijatych dokladu 009), jako ostatni doklady.</summary>
     Doklady_Prijate = Dokument
+    ' Jak je jmenuji okna prijatych dokladu (009).
+    Doklady = Dokument
+    FakturaPrijata = Dokument
+    Doklad = Dokument
+    Dodavatel = Dokument
 End Enum
 End Namespace

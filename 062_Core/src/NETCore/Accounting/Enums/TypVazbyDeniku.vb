@@ -13,5 +13,7 @@ Public Enum TypVazbyDeniku
     Prijemka = 90
     ''' <summary>Vydejka (DOKLADY_Prijemky.ID), jejiz denik ukazuje editor vydejky (052).</summary>
     Vydejka = Prijemka
+    ' Jak je jmenuji okna prijatych dokladu (009).
+    DoklZaloha = FinancniCeny
 End Enum
 End Namespace

@@ -49,7 +49,7 @@ Public Class Doklad
     ''' </summary>
     Public Shared Function CreateItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Zobrazeni As Enums.TypZobrazeniPolozek, ByVal BezDPH As Boolean, ByVal IDTyp As Integer,
                                       ByVal Mnozstvi As Double, ByVal IDSkupina As Integer, ByVal Kod As String, ByVal Nazev As String, ByVal Text As String, ByVal CenaMJ As Double, ByVal CenaCelkem As Double,
-                                      ByVal SazbaDPH As Double, ByVal CenaMJsDPH As Double, ByVal CenaCelkemsDPH As Double, ByVal Poznamka As String, ByVal Zpracovat As Boolean) As Integer
+                                      ByVal SazbaDPH As Double, ByVal CenaMJsDPH As Double, ByVal CenaCelkemsDPH As Double, Optional ByVal Poznamka As String = "", Optional ByVal Zpracovat As Boolean = True) As Integer
         Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, Mnozstvi_Prijem, Cena_MJ, Cena_MJ_PoSleve, Cena_MJ_Nakupni, Cena_Celkem_PoSleve, Poznamka) " &
                                  "VALUES (@Doklad, @Typ, @Produkt, @Mnozstvi, @Cena, @Cena, @Cena, @Celkem, @Poznamka) SELECT SCOPE_IDENTITY()", Database.Connection)
         Try

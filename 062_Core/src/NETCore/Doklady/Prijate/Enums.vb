@@ -35,6 +35,38 @@ Namespace NETCore.Doklady.Prijate.Enums
         ' Jak je jmenuji seznamy prijatych dokladu a dodacich listu (009) pri kopii do vydaneho dokladu.
         Prijemka_na_sklad = Zbozi
         NovaPolozka = Zbozi
+        ' Okna prijatych dokladu (009): polozky faktury a zalohy (DOKLADY_Polozky.ID_Doklad) a
+        ' polozky dodaciho listu (ID_DodaciList).
+        Doklady = 170
+        Faktury = Doklady
+        Polozky = Doklady
+        Detail = Doklady
+        VYSKLADNENE = Doklady
+        Normal = Doklady
+        Prijemky = Doklady
+        Zaloha = Doklady
+        Zalohy = Doklady
+        PrijemSledovaniNaSklade = Doklady
+        zpDodaciList = Doklady
+        DodaciListy = 171
+        PouzeSkladove = DodaciListy
+        Prijmuto = DodaciListy
+        zpDoklad = DodaciListy
+    ' Jak je jmenuji okna prijatych dokladu (009).
+    Doklad = Doklady
+    DodaciList = DodaciListy
+    Dodaci_List = DodaciListy
+    Prejimka = DodaciListy
+    Cizi_Polozky_Dokladu = Doklady
+    VsechnyZaDoklad = Doklady
+    VsechnyZaDodaciList = DodaciListy
+    TUZEMSKE = Doklady
+    ZAHRANICNI = Doklady
+    Brutto = Doklady
+    Standard = Doklady
+    S_polozkami = Doklady
+    SkupinyAPolozky = Doklady
+    NeaplikovatMarzi = Doklady
 End Enum
 
     ''' <summary>Jak se prijaty doklad otevre (PCLDoklady.Open): normalne, nebo se v okne dodaciho
@@ -46,6 +78,9 @@ End Enum
         BeginImport_Objednavky = 1
         BeginImport_XML = 2
         BeginImport_CarKod = 3
+        ' Jak je jmenuje novy prijaty doklad (009 frmAddDoklad): import polozek ze souboru, z objednavek.
+        ItemsImport = BeginImport_XML
+        ItemsFromOrdersImport = BeginImport_Objednavky
     End Enum
 
 End Namespace

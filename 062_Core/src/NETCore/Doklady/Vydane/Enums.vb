@@ -67,6 +67,23 @@ Namespace NETCore.Doklady.Vydane.Enums
         FakturaZaBody = 51
         ''' <summary>Zadny druh (seznam dodacich listu 009).</summary>
         Nedefinovano = Nedefinovan
+        ' Druhy, jak je jmenuji okna prijatych dokladu (009 PCLDoklady, frmAddDoklad).
+        FakturaBezneUhrazena = Faktura
+        FakturaBezneXDenSplatnost = Faktura
+        FakturaDobropis = DOB
+        ZalohovaFaktura = FakturaZalohova
+        dokladDodaciList = DodaciList
+        Zadny = Nedefinovan
+        ' Prijate doklady, jak je jmenuji okna a importy prijatych dokladu (009); FakturaOstatni je ostatni prijata faktura.
+        FP = Faktura
+        FaPrijata = Faktura
+        FakturaPrijata = Faktura
+        PrijataFaktura = Faktura
+        FakturaOstatni = 170
+        DZ = FakturaZalohova
+        Uvazek = DodaciList
+        VydejkaZboziDoCK = DodaciList
+        VydejkaInterni = Nedefinovan
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
@@ -80,6 +97,8 @@ Namespace NETCore.Doklady.Vydane.Enums
         Dobropisy = 2
         ''' <summary>Maloobchodni prodejka (paragon) je vydany doklad.</summary>
         Maloobchodni_prodejka = Vydane
+        ' Jak je jmenuji okna prijatych dokladu (009).
+        DodaciListy = Prijate
     End Enum
 
     ''' <summary>Vychozi tiskopisy vydanych dokladu (NETCore.Documents.Settings.Printing.IDBaseReport).</summary>

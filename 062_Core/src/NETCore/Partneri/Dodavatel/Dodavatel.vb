@@ -269,7 +269,25 @@ Public Class Dodavatel
                 Nastavit(ID, "BarCode_NeplatneZnaky_Konec", Value)
             End Set
         End Property
+
+        ''' <summary>Kod bez neplatnych znaku, ktere dodavatel ID pridava na zacatek a na konec.</summary>
+        Public Shared Function UpravitKod(ByVal Kod As String, ByVal ID As Integer) As String
+            Kod = Trim(Kod & "")
+            Dim Pocatek As Integer = NeplatneZnaky_Pocatek(ID), Konec As Integer = NeplatneZnaky_Konec(ID)
+            If Pocatek >= 0 AndAlso Konec >= 0 AndAlso Pocatek + Konec < Kod.Length Then Kod = Kod.Substring(Pocatek, Kod.Length - Pocatek - Konec)
+            Return Kod
+        End Function
     End Class
+
+    ''' <summary>Poradi poli souboru polozek dodavatele pro import polozek (SYSTEM_Kontakty.ImportFields).</summary>
+    Public Shared Property ImportFields(ByVal ID As Integer) As String
+        Get
+            Return Hodnota(ID, "ImportFields") & ""
+        End Get
+        Set(ByVal Value As String)
+            Nastavit(ID, "ImportFields", Value)
+        End Set
+    End Property
 
 End Class
 

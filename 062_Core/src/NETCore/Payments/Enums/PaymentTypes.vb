@@ -16,5 +16,9 @@ Public Enum PaymentTypes
     ' Kontaktni centrum (016): popisek formy uhrady partnera.
     CashMoney = Cash
     Transfers = BankTransfer
+    ' Jak je jmenuji okna prijatych dokladu (009).
+    Doklad = All
+    Prijata = All
+    Recieved = All
 End Enum
 End Namespace

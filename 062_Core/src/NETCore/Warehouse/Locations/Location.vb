@@ -14,6 +14,8 @@ Public Class Location
         EmptyPosition = 2
         Empty = 2
         DeletedPosition = 3
+        ' Jak je jmenuji okna prijatych dokladu (009).
+        PositionsOfCards = 1
     End Enum
 
     ''' <summary>Vyraz nazvu pozice nad tabulkou s aliasem Poz: neprazdne casti oddelene pomlckou.</summary>
@@ -54,6 +56,11 @@ Public Class Location
     Public Shared Function ExtendedPositionsWithPatternInOneLine(ByVal ColumnSkupina As String, ByVal IDSklad As Integer, ByVal Deleted As Boolean) As String
         Return "(SELECT string_agg(" & NazevPozice & ", ',') FROM SKLAD_Karty_Skupiny_Pozice Ext LEFT JOIN SKLAD_CIS_Pozice Poz ON Poz.ID=Ext.ID_Pozice " &
                "WHERE Ext.ID_Sklad=" & CInt(IDSklad) & " AND Ext.ID_Skupina=" & ColumnSkupina & " AND isnull(Ext.Deleted,0)" & If(Deleted, "=1", "<>1") & ")"
+    End Function
+
+    ''' <summary>Pozice skupiny ve skladu relace (viz vyse).</summary>
+    Public Shared Function ExtendedPositionsWithPatternInOneLine(ByVal ColumnSkupina As String, ByVal Deleted As Boolean) As String
+        Return ExtendedPositionsWithPatternInOneLine(ColumnSkupina, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, Deleted)
     End Function
 End Class
 End Namespace

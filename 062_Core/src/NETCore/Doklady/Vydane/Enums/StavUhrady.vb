@@ -31,5 +31,7 @@ Public Enum StavUhrady
     OdlozeneFU = 65536
     VrazenaFU = 131072
     Zapocteno = 262144
+    ' Jak je jmenuji okna prijatych dokladu (009).
+    All = Vse
 End Enum
 End Namespace

@@ -1,0 +1,75 @@
+Imports System.Data.SqlClient
+
+Namespace NETCore.Partneri.Minicross
+''' <summary>Minicross dodavatele podle caroveho kodu a kodu dodavatele (prejimka a import carovym kodem, 009).</summary>
+Partial Public Module MinicrossPartnera
+
+    ''' <summary>Polozka minicrossu dodavatele IDDodavatel s carovym kodem BarCode (SYSTEM_Kontakty_Cross.BarCode).</summary>
+    Public Function GetSupplierCodeByBarCode(ByVal BarCode As String, ByVal IDDodavatel As Integer) As Minicross
+        Return Najit("BarCode=@Kod", BarCode, IDDodavatel)
+    End Function
+
+    ''' <summary>Polozka minicrossu dodavatele IDDodavatel s jeho kodem Kod.</summary>
+    Public Function GetSupplierCodeDetailsBySupplierCode(ByVal Kod As String, ByVal IDDodavatel As Integer) As Minicross
+        Return Najit("Cizi_Kod=@Kod", Kod, IDDodavatel)
+    End Function
+
+    ''' <summary>Nase skupina (produkt) pro carovy kod dodavatele; -1, neni-li.</summary>
+    Public Function GetIDProduktByBarCode(ByVal BarCode As String, ByVal IDDodavatel As Integer) As Integer
+        Return GetSupplierCodeByBarCode(BarCode, IDDodavatel).IDSkupina
+    End Function
+
+    Private Function Najit(ByVal Podminka As String, ByVal Kod As String, ByVal IDDodavatel As Integer) As Minicross
+        Dim r As New Minicross
+        Dim cmd As New SqlCommand("SELECT TOP 1 isnull(ID_Produkt,-1) AS ID_Produkt, isnull(Cizi_Kod,'') AS Cizi_Kod, isnull(Cizi_Nazev,'') AS Cizi_Nazev FROM SYSTEM_Kontakty_Cross " &
+                                  "WHERE " & Podminka & " AND ID_Kontakt=@Dodavatel ORDER BY isnull(Is_True,0) DESC, ID", Database.Connection)
+        Dim rd As SqlDataReader = Nothing
+        Try
+            cmd.Parameters.AddWithValue("@Kod", Kod & "")
+            cmd.Parameters.AddWithValue("@Dodavatel", IDDodavatel)
+            rd = cmd.ExecuteReader
+            If rd.Read Then
+                r.IDSkupina = CInt(rd("ID_Produkt"))
+                r.CiziKod = Trim(rd("Cizi_Kod") & "")
+                r.CiziNazev = Trim(rd("Cizi_Nazev") & "")
+            End If
+        Finally
+            Database.Close(rd, cmd)
+        End Try
+        Return r
+    End Function
+End Module
+End Namespace
+
+Namespace NETCore.Produkty
+Partial Public Class Skupina
+    ''' <summary>Skupina (karta SKLAD_Produkty) s carovym kodem BarCode; -1, neni-li.</summary>
+    Public Shared Function GetIDForBarCode(ByVal BarCode As String) As Integer
+        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE CarovyKod=@Kod ORDER BY ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Kod", BarCode & "")
+            Return CInt(Val(cm.ExecuteScalar & "-1"))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+End Class
+End Namespace
+
+Namespace NETCore.Warehouse.SkladoveKarty
+Partial Public Class Skupina
+    ''' <summary>Prida skupine IDSkupina ve skladu IDSklad pozici IDPozice (SKLAD_Karty_Skupiny_Pozice), nema-li ji.</summary>
+    Public Shared Sub AddPozice(ByVal IDPozice As Integer, ByVal IDSkupina As Integer, ByVal IDSklad As Integer)
+        Dim cm As New SqlCommand("IF NOT EXISTS (SELECT ID FROM SKLAD_Karty_Skupiny_Pozice WHERE ID_Pozice=@Pozice AND ID_Skupina=@Skupina AND ID_Sklad=@Sklad AND isnull(Deleted,0)=0) " &
+                                 "INSERT INTO SKLAD_Karty_Skupiny_Pozice (ID_Sklad, ID_Skupina, ID_Pozice, Deleted) VALUES (@Sklad, @Skupina, @Pozice, 0)", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Pozice", IDPozice)
+            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
+            cm.Parameters.AddWithValue("@Sklad", IDSklad)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+End Class
+End Namespace
