@@ -1,0 +1,63 @@
+-- 009 Prijem: received documents (PCLDoklady and its editors, PRIJATE_DOKL_SEZNAM, PRIJ_DOD_LIST).
+-- A liability outside the system (ZavazekMimoIS), the kind of a received advance invoice, the
+-- supplier's item-import field order, the cards' reference prices and label setting, and the log
+-- of changes to delivered quantities of the goods check (by barcode or by hand).
+ALTER TABLE DOKLADY ADD Je_MimoIS int NULL, ID_TypZalohy int NULL
+GO
+
+ALTER TABLE SYSTEM_Kontakty ADD ImportFields nvarchar(max) NULL
+GO
+
+-- The business case a received document belongs to, by its number.
+ALTER TABLE DOKLADY_ObchodniPripady ADD Cislo nvarchar(50) NULL
+GO
+
+ALTER TABLE SKLAD_Produkty ADD ID_RCRule2 int NULL, Cena_RC1 float NULL, Cena_RC2 float NULL, Stitek_Tisk1ks int NULL
+GO
+
+CREATE TABLE DOKLADY_Prejimka_BarCodeDetails (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Typ int NULL,
+    ID_Polozka int NULL,
+    ID_Uzivatel int NULL,
+    Mnozstvi float NULL,
+    Datum datetime NULL
+)
+GO
+
+-- The kinds a received invoice may take (frmAddDoklad lists those shown; tax kinds apart).
+ALTER TABLE DOKLADY_CIS_Druhy ADD Zobrazit int NULL, Je_Danovy int NULL
+GO
+UPDATE DOKLADY_CIS_Druhy SET Zobrazit=1, Je_Danovy=1 WHERE ID IN (1, 8)
+GO
+
+-- The received invoice's tax type; fixed exchange rates by period (day D, month M, quarter Q,
+-- year R) that a new received document reads its rate from.
+ALTER TABLE DOKLADY ADD ID_TypDanovy int NULL, ID_Objednatel int NULL, Vyrizuje nvarchar(50) NULL, Je_Dodano int NULL, Je_Dodano_Datum datetime NULL,
+    Castka_Celkem_Cizi float NULL, Je_Zahranicni_BezDPH int NULL, Kurz_DPH float NULL
+GO
+
+CREATE TABLE GLOBAL_KurzyMen_Platne (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_TypObdobi int NULL,
+    ID_Mena int NULL,
+    D int NULL,
+    M int NULL,
+    Q int NULL,
+    R int NULL,
+    Kurz decimal(18,4) NULL,
+    Kurz_Mnozstvi decimal(18,4) NULL
+)
+GO
+
+-- The partner-name view gains the partner's country (the received documents' list by region).
+DROP VIEW V_KONTAKTY_NAZEV
+GO
+
+CREATE VIEW V_KONTAKTY_NAZEV AS
+SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev, SYSTEM_KONTAKTY.JeDodavatel_Zkratka AS Dodavatel_Zkratka, SYSTEM_KONTAKTY.ICO, SYSTEM_KONTAKTY.DIC,
+       SYSTEM_KONTAKTY.Ulice AS ADR_Ulice, SYSTEM_KONTAKTY.PSC AS ADR_PSC, SYSTEM_KONTAKTY.Mesto AS ADR_Mesto,
+       SYSTEM_KONTAKTY.Okres AS ADR_Okres, SYSTEM_KONTAKTY.Kraj AS ADR_Kraj, SYSTEM_KONTAKTY.Stat AS ADR_Stat,
+       SYSTEM_KONTAKTY.VychoziFormaUhrady, SYSTEM_KONTAKTY.ID_Stat
+FROM SYSTEM_KONTAKTY
+GO

@@ -1,0 +1,98 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+Imports IxleZa.Prijem
+
+''' <summary>
+''' 009's received documents on the SQL Server stand-in, through PCLDoklady as MapClasses hands it
+''' to Core: a received invoice made in frmAddDoklad, saved in its editor, reopened and found in
+''' PRIJATE_DOKL_SEZNAM; a supplier's delivery note edited and deleted from PRIJ_DOD_LIST.
+''' </summary>
+<Collection("Start")>
+Public Class PrijemPrijateDokladyTests
+    Implements IDisposable
+
+    Private ReadOnly IDDodavatel As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.Doklady.Prijate.Doklad.SetNew(PCLDoklady.GetNew)
+        IDDodavatel = CInt(Value("INSERT INTO SYSTEM_KONTAKTY (NazevFirmy, JeDodavatel_Zkratka, ID_Stat) VALUES (N'Prijate dodavatel', N'PRD', (SELECT ID FROM a_Ciselnik WHERE CiselnikID=5 AND Val_2=N'CZ')) SELECT SCOPE_IDENTITY()"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each F In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf F Is FrmPrijateDoklady OrElse TypeOf F Is Seznam_PrijateDodaciListy Then F.Dispose()
+        Next
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID) OR ID_DodaciList IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID)", IDDodavatel)
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", IDDodavatel)
+        Value("DELETE FROM SYSTEM_KONTAKTY WHERE ID=@ID", IDDodavatel)
+    End Sub
+
+    Private Shared Function Radek(Grd As UltraGrid, ID As Integer) As UltraGridRow
+        Cekej(Function() Grd.Rows.Cast(Of UltraGridRow).Any(Function(x) CInt(x.Cells("ID").Value) = ID))
+        Dim R = Grd.Rows.Cast(Of UltraGridRow).Single(Function(x) CInt(x.Cells("ID").Value) = ID)
+        Grd.Selected.Rows.Clear()
+        R.Selected = True
+        Grd.ActiveRow = R
+        Return R
+    End Function
+
+    <Fact>
+    Public Sub PRIJATE_DOKL_SEZNAM_InvoiceMadeSavedReopenedAndListed()
+        Dim ID As Integer = -1
+        Dim Texty = Dialogy(Sub() ID = Core.NETCore.Doklady.Prijate.Doklad.GetNew.Add(Core.NETCore.Doklady.Vydane.Enums.TypyPrijatychFaktur.Fakura, IDDodavatel),
+                            Sub(Dlg)
+                                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboDruhDokladu").Value = 1
+                                Find(Of Ixleza.Controls.ITextEditor)(Dlg, "TxtCisloDokladu").Text = "FA-009-1"
+                                ' The issue date typed in; the date of taxable supply follows it.
+                                Find(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(Dlg, "DT_Vystaveni").Value = Date.Today
+                                DirectCast(Dlg, Ixleza.Controls.NForm).ConfirmDialog()
+                            End Sub,
+                            Sub(Editor)
+                                Find(Of Ixleza.Controls.ITextEditor)(Editor, "TxtPoznamka").Text = "Faktura za díly"
+                                Klik(Find(Of Control)(Editor, "BtnOK"))
+                            End Sub)
+        Assert.True(ID > 0, String.Join(" | ", Texty))
+        Assert.Equal("FA-009-1", Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", ID).ToString)
+        Assert.Equal("Faktura za díly", Value("SELECT Poznamka FROM DOKLADY WHERE ID=@ID", ID).ToString)
+        Dim Znovu As String = Nothing
+        Dialogy(Sub() Core.NETCore.Doklady.Prijate.Doklad.GetNew.Open(ID),
+                Sub(Editor)
+                    Znovu = Find(Of Ixleza.Controls.ITextEditor)(Editor, "TxtPoznamka").Text
+                    Klik(Find(Of Control)(Editor, "BtnStorno"))
+                End Sub)
+        Assert.Equal("Faktura za díly", Znovu)
+        If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(85) Then Return
+        Using F As New FrmPrijateDoklady
+            F.Show()
+            Application.DoEvents()
+            Dim R = Radek(Find(Of UltraGrid)(F, "Grd"), ID)
+            Assert.Equal("FA-009-1", R.Cells("Cislo_Dokladu").Value.ToString)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PRIJ_DOD_LIST_DeliveryNoteEditedAndDeleted()
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.DodaciList, IDDodavatel, IDDodavatel, 1, "DL-009-1", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(102) Then Return
+        Using F As New Seznam_PrijateDodaciListy
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Seznam_Doklady_DodaciListy)(F, "Seznam_Doklady_DodaciListy1")
+            Dim Grd = Find(Of UltraGrid)(Seznam, "Grd")
+            Radek(Grd, ID)
+            Dim Texty = Dialogy(Sub() Nastroj(Seznam, "Edit"),
+                                Sub(Editor)
+                                    Find(Of Ixleza.Controls.ITextEditor)(Editor, "TxtPoznamka").Text = "Dodáno ráno"
+                                    Klik(Find(Of Control)(Editor, "BtnOK"))
+                                End Sub)
+            Assert.Equal("Dodáno ráno", Value("SELECT Poznamka FROM DOKLADY WHERE ID=@ID", ID).ToString)
+            Radek(Grd, ID)
+            Dialogy(Sub() Nastroj(Seznam, "Delete"), Odpoved(DialogResult.Yes))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID=@ID", ID)))
+        End Using
+    End Sub
+End Class
