@@ -55,21 +55,3 @@ Partial Public Class Skupina
     End Function
 End Class
 End Namespace
-
-Namespace NETCore.Warehouse.SkladoveKarty
-Partial Public Class Skupina
-    ''' <summary>Prida skupine IDSkupina ve skladu IDSklad pozici IDPozice (SKLAD_Karty_Skupiny_Pozice), nema-li ji.</summary>
-    Public Shared Sub AddPozice(ByVal IDPozice As Integer, ByVal IDSkupina As Integer, ByVal IDSklad As Integer)
-        Dim cm As New SqlCommand("IF NOT EXISTS (SELECT ID FROM SKLAD_Karty_Skupiny_Pozice WHERE ID_Pozice=@Pozice AND ID_Skupina=@Skupina AND ID_Sklad=@Sklad AND isnull(Deleted,0)=0) " &
-                                 "INSERT INTO SKLAD_Karty_Skupiny_Pozice (ID_Sklad, ID_Skupina, ID_Pozice, Deleted) VALUES (@Sklad, @Skupina, @Pozice, 0)", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Pozice", IDPozice)
-            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
-            cm.Parameters.AddWithValue("@Sklad", IDSklad)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
-    End Sub
-End Class
-End Namespace

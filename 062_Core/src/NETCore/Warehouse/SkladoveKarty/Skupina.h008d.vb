@@ -53,7 +53,8 @@ Partial Public Class Skupina
     ''' <summary>Priradi skupine IDSkupina ve skladu IDSklad pozici IDPozice (kdo a kdy ji pridal).</summary>
     Public Shared Sub AddPozice(ByVal IDPozice As Integer, ByVal IDSkupina As Integer, ByVal IDSklad As Integer)
         Using cn As SqlConnection = Database.Connection
-            Dim cm As New SqlCommand("INSERT INTO SKLAD_Karty_Skupiny_Pozice (ID_Sklad, ID_Skupina, ID_Pozice, Deleted, Created_Date, Created_IDUser) VALUES (@Sklad, @Skupina, @Pozice, 0, getdate(), @User)", cn)
+            Dim cm As New SqlCommand("IF NOT EXISTS (SELECT ID FROM SKLAD_Karty_Skupiny_Pozice WHERE ID_Pozice=@Pozice AND ID_Skupina=@Skupina AND ID_Sklad=@Sklad AND isnull(Deleted,0)=0) " &
+                                     "INSERT INTO SKLAD_Karty_Skupiny_Pozice (ID_Sklad, ID_Skupina, ID_Pozice, Deleted, Created_Date, Created_IDUser) VALUES (@Sklad, @Skupina, @Pozice, 0, getdate(), @User)", cn)
             cm.Parameters.AddWithValue("@Sklad", IDSklad)
             cm.Parameters.AddWithValue("@Skupina", IDSkupina)
             cm.Parameters.AddWithValue("@Pozice", IDPozice)
