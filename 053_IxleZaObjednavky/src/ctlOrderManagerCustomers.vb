@@ -502,7 +502,7 @@ Public Class ctlOrderManagerCustomers
                 .EditorComponent = cboStavZpracovani
                 .CellDisplayStyle = CellDisplayStyle.FormattedText
                 .ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.OnMouseEnter
-                .Style = ColumnStyle.DropDownList
+                .Style = UltraWinGrid.ColumnStyle.DropDownList
             End With
 
             With .Columns("TypPolozky")

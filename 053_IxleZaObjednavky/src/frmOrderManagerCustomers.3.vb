@@ -186,7 +186,7 @@ Partial Public Class frmOrderManagerCustomers
                         .EditorComponent = Me.cboStavZpracovani
 
                         .CellDisplayStyle = CellDisplayStyle.PlainText
-                        .ButtonDisplayStyle = ButtonDisplayStyle.Always
+                        .ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.Always
                         .Style = Infragistics.Win.UltraWinGrid.ColumnStyle.DropDownList
 
                     End With
@@ -270,7 +270,7 @@ Partial Public Class frmOrderManagerCustomers
 
                     .Columns("MJObjednat").CellActivation = Activation.AllowEdit
                     .Columns("MJObjednat").CellDisplayStyle = CellDisplayStyle.PlainText
-                    .Columns("MJObjednat").ButtonDisplayStyle = ButtonDisplayStyle.Always
+                    .Columns("MJObjednat").ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.Always
                     ' Quantity cells in the supplier band use the shared numeric editor. This is
                     ' the only data column in this band left editable, even though clicking a cell
                     ' selects the row.
@@ -282,7 +282,7 @@ Partial Public Class frmOrderManagerCustomers
 
                     ' ThisButton is shown as a narrow fixed-width button with an arrow image. It
                     ' is excluded from filtering and grouping.
-                    .Columns("ThisButton").ButtonDisplayStyle = ButtonDisplayStyle.Always
+                    .Columns("ThisButton").ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.Always
                     .Columns("ThisButton").CellButtonAppearance.Image = My.Resources.navigate_left_16
                     .Columns("ThisButton").CellButtonAppearance.ImageHAlign = HAlign.Center
                     .Columns("ThisButton").CellButtonAppearance.ImageVAlign = VAlign.Middle
@@ -402,7 +402,7 @@ Partial Public Class frmOrderManagerCustomers
 
                     .Columns("MJObjednat").CellActivation = Activation.AllowEdit
                     .Columns("MJObjednat").CellDisplayStyle = CellDisplayStyle.PlainText
-                    .Columns("MJObjednat").ButtonDisplayStyle = ButtonDisplayStyle.Always
+                    .Columns("MJObjednat").ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.Always
                     ' The warehouse band uses the same numeric editor, so any change to nmObjednat
                     ' affects both bands.
                     .Columns("MJObjednat").EditorComponent = Me.nmObjednat
@@ -411,7 +411,7 @@ Partial Public Class frmOrderManagerCustomers
                     .Columns("NakupniCena").CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
                     .Columns("Cena_MJ").CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
 
-                    .Columns("ThisButton").ButtonDisplayStyle = ButtonDisplayStyle.Always
+                    .Columns("ThisButton").ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.Always
                     .Columns("ThisButton").CellButtonAppearance.Image = My.Resources.navigate_left_16
                     .Columns("ThisButton").CellButtonAppearance.ImageHAlign = HAlign.Center
                     .Columns("ThisButton").CellButtonAppearance.ImageVAlign = VAlign.Middle

@@ -5,6 +5,7 @@ Imports Infragistics.Win.UltraWinGrid
 Imports Ixleza.Controls
 Imports Core.NETCore.Objednavky.Odberatele
 Imports Core.NETCore.Objednavky
+Imports Core.NETCore.Database
 
 Partial Public Class frmOrderManagerCustomers
     Inherits IForm

@@ -105,6 +105,7 @@ Namespace Infragistics.Win.UltraWinGrid
         ToggleEditMode
         NextRowByTabSequence
         PrevRowByTabSequence
+        FirstColumn
     End Enum
     Public Enum SummaryType
         Average = 0 : Count : Formula : Maximum : Minimum : Sum : Custom
@@ -1372,7 +1373,8 @@ Namespace Infragistics.Win.UltraWinGrid
             _grid = grid
         End Sub
         Private Function Items() As List(Of UltraGridCell)
-            Return _grid.SelectedCells.Cast(Of DataGridViewCell).Where(Function(c) Not c.OwningRow.IsNewRow).
+            ' While the grid binds, a cell's column may not be in the band yet: such cells are left out.
+            Return _grid.SelectedCells.Cast(Of DataGridViewCell).Where(Function(c) Not c.OwningRow.IsNewRow AndAlso _grid.ColumnOf(c.OwningColumn) IsNot Nothing).
                 OrderBy(Function(c) c.RowIndex).ThenBy(Function(c) c.ColumnIndex).
                 Select(Function(c) _grid.RowOf(c.OwningRow).Cells(_grid.ColumnOf(c.OwningColumn))).ToList
         End Function
@@ -1539,7 +1541,7 @@ Namespace Infragistics.Win.UltraWinGrid
     ''' Grid on a DataGridView. Binding a DataSource (a DataSet gives its first table) builds the
     ''' band's columns, raises InitializeLayout and then InitializeRow for every row.
     ''' </summary>
-    Public Class UltraGrid
+    Partial Public Class UltraGrid
         Inherits DataGridView
         Implements ISupportInitialize
 
@@ -1812,11 +1814,15 @@ Namespace Infragistics.Win.UltraWinGrid
 
         ''' <summary>The filter of the child table's rows that belong to the parent row (none for Nothing).</summary>
         Private Function ChildFilter(drv As DataRowView) As String
+            Return ChildFilter(drv, _childRelation)
+        End Function
+        ''' <summary>The filter of the rows of relation rel's child table that belong to the parent row.</summary>
+        Friend Shared Function ChildFilter(drv As DataRowView, rel As DataRelation) As String
             If drv Is Nothing Then Return "1=0"
             Dim Parts As New List(Of String)
-            For i = 0 To _childRelation.ChildColumns.Length - 1
-                Dim v = drv.Row(_childRelation.ParentColumns(i))
-                Dim c = "[" & _childRelation.ChildColumns(i).ColumnName.Replace("]", "\]") & "]"
+            For i = 0 To rel.ChildColumns.Length - 1
+                Dim v = drv.Row(rel.ParentColumns(i))
+                Dim c = "[" & rel.ChildColumns(i).ColumnName.Replace("]", "\]") & "]"
                 If IsDBNull(v) Then
                     Parts.Add(c & " IS NULL")
                 ElseIf TypeOf v Is String OrElse TypeOf v Is Guid Then
@@ -1919,6 +1925,12 @@ Namespace Infragistics.Win.UltraWinGrid
                     Return r IsNot Nothing AndAlso r.Activate
                 Case UltraGridAction.DeleteRows : DeleteSelectedRows() : Return True
                 Case UltraGridAction.UndoCell, UltraGridAction.UndoRow : Return CancelEdit()
+                Case UltraGridAction.FirstColumn
+                    If CurrentCell Is Nothing Then Return False
+                    Dim c = MyBase.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+                    If c Is Nothing Then Return False
+                    CurrentCell = MyBase.Rows(CurrentCell.RowIndex).Cells(c.Index)
+                    Return True
             End Select
             Return False
         End Function

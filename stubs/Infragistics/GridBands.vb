@@ -11,12 +11,15 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Default Public ReadOnly Property Item(index As Object) As UltraGridChildBand
             Get
+                If TypeOf index Is Integer AndAlso CInt(index) > 0 Then Return New UltraGridChildBand(_row, CInt(index))
                 Return New UltraGridChildBand(_row)
             End Get
         End Property
+        ''' <summary>One band for each child relation of the bound table.</summary>
         Public ReadOnly Property Count As Integer
             Get
-                Return If(_row.Grid.ChildGrid Is Nothing, 0, 1)
+                If _row.Grid.ChildGrid Is Nothing Then Return 0
+                Return Math.Max(1, If(_row.Grid.BoundView?.Table.ChildRelations.Count, 1))
             End Get
         End Property
         ''' <summary>The first child row of the row (Nothing when it has none).</summary>
@@ -28,7 +31,9 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Public Function GetEnumerator() As IEnumerator(Of UltraGridChildBand)
             Dim Bands As New List(Of UltraGridChildBand)
-            If Count > 0 Then Bands.Add(Item(0))
+            For i = 0 To Count - 1
+                Bands.Add(Item(i))
+            Next
             Return Bands.GetEnumerator
         End Function
     End Class
@@ -36,16 +41,20 @@ Namespace Infragistics.Win.UltraWinGrid
     ''' <summary>A child band of one row: the band and the row's child rows.</summary>
     Public Class UltraGridChildBand
         Private ReadOnly _row As UltraGridRow
-        Friend Sub New(row As UltraGridRow)
-            _row = row
+        ''' <summary>Which child relation: 0 is shown in the child grid, the others in grids of their own (GridChildBands2.vb).</summary>
+        Private ReadOnly _index As Integer
+        Friend Sub New(row As UltraGridRow, Optional index As Integer = 0)
+            _row = row : _index = index
         End Sub
         Public ReadOnly Property Band As UltraGridBand
             Get
+                If _index > 0 Then Return _row.Grid.ExtraChildGrid(_row, _index).DisplayLayout.Bands(0)
                 Return _row.Grid.ChildGrid.DisplayLayout.Bands(0)
             End Get
         End Property
         Public ReadOnly Property Rows As RowsCollection
             Get
+                If _index > 0 Then Return _row.Grid.ExtraChildGrid(_row, _index).Rows
                 _row.Grid.ShowChildRows(_row)
                 Return _row.Grid.ChildGrid.Rows
             End Get

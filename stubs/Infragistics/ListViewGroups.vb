@@ -144,3 +144,15 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property ShowEditorButtons As ShowEditorButtons
     End Class
 End Namespace
+Namespace Infragistics.Win.UltraWinListView
+    ''' <summary>The checked items of a list view; Exists asks for an item by its key.</summary>
+    Public Class CheckedItemsCollection
+        Inherits List(Of UltraListViewItem)
+        Public Sub New(items As IEnumerable(Of UltraListViewItem))
+            MyBase.New(items)
+        End Sub
+        Public Overloads Function Exists(key As String) As Boolean
+            Return Me.Any(Function(i) i.Key = key)
+        End Function
+    End Class
+End Namespace

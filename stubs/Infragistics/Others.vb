@@ -933,9 +933,9 @@ Namespace Infragistics.Win.UltraWinListView
         End Sub
         Public ReadOnly Property Appearances As New AppearancesCollection
         ''' <summary>The items whose check box is checked, in list order.</summary>
-        Public Shadows ReadOnly Property CheckedItems As List(Of UltraListViewItem)
+        Public Shadows ReadOnly Property CheckedItems As CheckedItemsCollection
             Get
-                Return MyBase.Items.Cast(Of UltraListViewItem).Where(Function(i) i.Checked).ToList
+                Return New CheckedItemsCollection(MyBase.Items.Cast(Of UltraListViewItem).Where(Function(i) i.Checked))
             End Get
         End Property
         Public Shadows ReadOnly Property Items As ItemsCollection

@@ -32,6 +32,10 @@ Partial Public Class [Global]
         Public Enum OrderClosingTypes
             [Default] = 0
             ByItems = 1
+            ''' <summary>Objednano je cele mnozstvi odeslanych a nevyrizenych objednavek (manazer objednavek na sklad).</summary>
+            Packaging = 140
+            ''' <summary>Objednano je jen to, co na odeslanych objednavkach zbyva dodat (objednano - dodano - zruseno).</summary>
+            Unpack = 141
         End Enum
 
         Public Class OrderSupplier

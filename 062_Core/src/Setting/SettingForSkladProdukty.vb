@@ -71,6 +71,13 @@ Public Class SettingForSkladProdukty
         End Get
     End Property
 
+    ''' <summary>Nakupni cena 2 (SKLAD_Produkty.Cena_Nakupni2) ma prednost pred nakupni cenou, je-li kladna (radek 70000140, 0/1).</summary>
+    Public Shared ReadOnly Property PouzivatNakupniCenu2 As Boolean
+        Get
+            Return Value(70000140) = "1"
+        End Get
+    End Property
+
     Private Shared Function Value(ByVal ID As Integer) As String
         Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
         Try

@@ -131,5 +131,10 @@ Public Class Skupina
         End Try
     End Sub
 
+
+    ''' <summary>Stav skupiny IDSkupina ve skladu IDSklad.</summary>
+    Public Shared Function MJSkladem(ByVal IDSkupina As Integer, ByVal IDSklad As Integer) As Double
+        Return MJSkladem(IDSkupina, IDSklad, False, False, True)
+    End Function
 End Class
 End Namespace

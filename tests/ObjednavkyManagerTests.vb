@@ -1,0 +1,134 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+Imports IxleZa.Objednavky
+
+''' <summary>
+''' 053's order managers through their own screens on the SQL Server stand-in: orderwizard
+''' (frmOrderManagerStock: groups below their minimum with the suppliers that sell them, a proposal,
+''' supplier orders made in frmOrderManagerConfirmation) and orderwizardcustomers
+''' (frmOrderManagerCustomers: open customer order items to order from suppliers).
+''' </summary>
+<Collection("Start")>
+Public Class ObjednavkyManagerTests
+    Implements IDisposable
+
+    Private ReadOnly IDDodavatel As Integer
+    Private ReadOnly IDSkupina As Integer
+    Private ReadOnly IDProdukt As Integer
+    Private ReadOnly Closing As String
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        ' As MapClasses does.
+        Core.NETCore.Objednavky.Dodavatele.Objednavka.SetNew(PCLObjednavkyDodavatele.GetInterface)
+        IDDodavatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel, JeDodavatel_Zbozi, JeDodavatel_Zkratka) VALUES (N'Test 053M Dodavatel', 1, 1, N'T53M'); SELECT SCOPE_IDENTITY()"))
+        IDSkupina = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, Archivace) VALUES (N'T053M-SVICKA', 1, 0); SELECT SCOPE_IDENTITY()"))
+        IDProdukt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent, ID_Level, Archivace, ID_Dodavatel, Cena_Nakupni) VALUES (N'T053M-SVICKA', " & IDSkupina & ", 2, 0, @ID, 120); SELECT SCOPE_IDENTITY()", IDDodavatel))
+        ' The stock manager counts what is on order as its setting of closing supplier orders says.
+        Closing = CStr(Value("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100053001") & "")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Assembly Is GetType(PCLUI).Assembly).ToList
+            f.Dispose()
+        Next
+        SetClosing(Closing)
+        Value("DELETE FROM OBJEDNAVKY_Polozky_Vazby WHERE ID_Polozka IN (SELECT ID FROM OBJEDNAVKY_Polozky WHERE ID_Produkt=@ID)", IDProdukt)
+        Value("DELETE FROM OBJEDNAVKY WHERE ID IN (SELECT ID_Objednavka FROM OBJEDNAVKY_Polozky WHERE ID_Produkt=@ID); DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Produkt=@ID", IDProdukt)
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt=@ID", IDProdukt)
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'T053M-SVICKA'")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", IDDodavatel)
+    End Sub
+
+#Region "Helpers"
+    Private Shared Sub SetClosing(Hodnota As String)
+        Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100053001")
+        Value("INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (100053001, N'" & Hodnota & "')")
+    End Sub
+
+    ''' <summary>Runs Action; each modal window that opens meanwhile is handed once to Handle.</summary>
+    Private Shared Sub Dialogs(Action As Action, Handle As Action(Of Form))
+        Dim Seen As New HashSet(Of Form)
+        Using Tick As New Timer With {.Interval = 150}
+            AddHandler Tick.Tick, Sub()
+                                      Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                      If f Is Nothing OrElse Seen.Contains(f) Then Return
+                                      Seen.Add(f)
+                                      f.BeginInvoke(New MethodInvoker(Sub() Handle(f)))
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+    End Sub
+
+    ''' <summary>Opens the stock manager as MainForm's RunModuleInternal does for orderwizard (New, Show).</summary>
+    Private Shared Function OpenStock() As frmOrderManagerStock
+        Dim F As New frmOrderManagerStock
+        F.ModuleKey = "orderwizard"
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    Private Shared Function Click(F As Form, Name As String) As Form
+        Find(Of Ixleza.Controls.IStandardButton)(F, Name).PerformClick()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    Private Function GroupRow(F As Form) As UltraGridRow
+        Return Find(Of UltraGrid)(F, "grd").Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) CInt(r.Cells("IDSkupina").Value) = IDSkupina)
+    End Function
+
+    Private Function SupplierOrders() As List(Of Integer)
+        Dim r As New List(Of Integer)
+        Using cn = Core.NETCore.Database.Connection, cm As New Data.SqlClient.SqlCommand("SELECT ID FROM OBJEDNAVKY WHERE ID_Typ=2 AND ID_Kontakt=@ID ORDER BY ID", cn)
+            cm.Parameters.AddWithValue("@ID", IDDodavatel)
+            Using rd = cm.ExecuteReader
+                While rd.Read
+                    r.Add(CInt(rd(0)))
+                End While
+            End Using
+        End Using
+        Return r
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub orderwizard_ProposesTheMinimumAndOrdersItFromTheSupplier()
+        SetClosing("140")
+        Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, Minimum_MJ, Maximum_MJ) VALUES (1, @ID, 2, 5, 10)", IDProdukt)
+        Using F = OpenStock()
+            Click(F, "btnRefresh")
+            Dim Row = GroupRow(F)
+            Assert.NotNull(Row)
+            Assert.Equal(2.0, CDbl(Row.Cells("MJZustatek").Value))
+            Dim Supplier = Row.ChildBands(0).Rows.Cast(Of UltraGridRow).Single
+            Assert.Equal(IDDodavatel, CInt(Supplier.Cells("ID_Dodavatel").Value))
+            Assert.Equal(120.0, CDbl(Supplier.Cells("NakupniCena").Value))
+
+            ' The proposal up to the minimum goes to the cheapest supplier: 5 less the 2 in stock.
+            Find(Of Ixleza.Controls.IStandardOption)(F, "optNavrhDoMinima").Checked = True
+            Find(Of Ixleza.Controls.IStandardOption)(F, "optPouzeDodavatele").Checked = True
+            Click(F, "btnNavrh")
+            Assert.Equal(3.0, CDbl(Supplier.Cells("MJObjednat").Value))
+
+            ' Create orders: yes to the question, then OK in the confirmation of the supplier orders.
+            Dialogs(Sub() Click(F, "btnVytvoritObjednavku"), Sub(d) d.DialogResult = DialogResult.Yes)
+            Dim C = Application.OpenForms.OfType(Of frmOrderManagerConfirmation).Single
+            Assert.Equal(1, Find(Of Ixleza.Controls.IListView)(C, "lstOrders").CheckedItems.Count)
+            Click(C, "BtnOK")
+
+            Dim ID = SupplierOrders().Single
+            Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
+            Assert.Equal(IDProdukt, CInt(Value("SELECT ID_Produkt FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
+        End Using
+    End Sub
+End Class
