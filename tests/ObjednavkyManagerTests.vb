@@ -131,4 +131,36 @@ Public Class ObjednavkyManagerTests
             Assert.Equal(IDProdukt, CInt(Value("SELECT ID_Produkt FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub orderwizardcustomers_OrdersACustomersItemFromTheSupplierAndLinksIt()
+        Dim IDObjednavka = CInt(Value("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, Cislo_Objednavky, ID_Kontakt, ID_Prijemce, ID_Stredisko, ID_Sklad) VALUES (1, getdate(), N'T053M-ODB', @ID, -1, 1, 1); SELECT SCOPE_IDENTITY()", IDDodavatel))
+        Dim IDPolozka = CInt(Value("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, Mnozstvi, Mnozstvi_Dodano, Mnozstvi_Zruseno, Cena_MJ_PoSleve) VALUES (" & IDObjednavka & ", @ID, 4, 1, 0, 150); SELECT SCOPE_IDENTITY()", IDProdukt))
+        ' As MainForm's RunModuleInternal does for orderwizardcustomers (New, Show).
+        Using F As New frmOrderManagerCustomers
+            F.ModuleKey = "orderwizardcustomers"
+            F.Show()
+            Application.DoEvents()
+            Click(F, "btnRefresh")
+            Dim Row = Find(Of UltraGrid)(F, "grd").Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("IDPolozkaObjednavky").Value) = IDPolozka)
+            ' Still to order: 4 less the 1 delivered.
+            Assert.Equal(3.0, CDbl(Row.Cells("MJObjednat").Value))
+            Dim Supplier = Row.ChildBands(0).Rows.Cast(Of UltraGridRow).Single
+            Assert.Equal(120.0, CDbl(Supplier.Cells("NakupniCena").Value))
+
+            Find(Of Ixleza.Controls.IStandardOption)(F, "optPouzeDodavatele").Checked = True
+            Click(F, "btnNavrh")
+            Assert.Equal(3.0, CDbl(Supplier.Cells("MJObjednat").Value))
+
+            Click(F, "btnVytvorit")
+            Click(Application.OpenForms.OfType(Of frmOrderManagerConfirmation).Single, "BtnOK")
+
+            Dim ID = SupplierOrders().Single(Function(o) o <> IDObjednavka)
+            Dim IDPolozkaDodavatele = CInt(Value("SELECT ID FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID))
+            Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID=@ID", IDPolozkaDodavatele)))
+            ' The supplier's item covers the customer's, which is now ordered.
+            Assert.Equal(IDPolozka, CInt(Value("SELECT ID_PolozkaOdberatele FROM OBJEDNAVKY_Polozky_Vazby WHERE ID_Polozka=@ID", IDPolozkaDodavatele)))
+            Assert.Equal(3.0, CDbl(Value("SELECT Objednano FROM OBJEDNAVKY_Polozky WHERE ID=@ID", IDPolozka)))
+        End Using
+    End Sub
 End Class
