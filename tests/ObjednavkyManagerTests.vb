@@ -42,6 +42,7 @@ Public Class ObjednavkyManagerTests
         Value("DELETE FROM OBJEDNAVKY_Polozky_Vazby WHERE ID_Polozka IN (SELECT ID FROM OBJEDNAVKY_Polozky WHERE ID_Produkt=@ID)", IDProdukt)
         Value("DELETE FROM OBJEDNAVKY WHERE ID IN (SELECT ID_Objednavka FROM OBJEDNAVKY_Polozky WHERE ID_Produkt=@ID); DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Produkt=@ID", IDProdukt)
         Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt=@ID", IDProdukt)
+        Value("DELETE FROM PROVOZOVNY_CIS_Sklady WHERE Name=N'Test 053M sklad'")
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'T053M-SVICKA'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", IDDodavatel)
     End Sub
@@ -161,6 +162,59 @@ Public Class ObjednavkyManagerTests
             ' The supplier's item covers the customer's, which is now ordered.
             Assert.Equal(IDPolozka, CInt(Value("SELECT ID_PolozkaOdberatele FROM OBJEDNAVKY_Polozky_Vazby WHERE ID_Polozka=@ID", IDPolozkaDodavatele)))
             Assert.Equal(3.0, CDbl(Value("SELECT Objednano FROM OBJEDNAVKY_Polozky WHERE ID=@ID", IDPolozka)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub orderwizard_CountsOnlyWhatIsStillToComeWhenOrdersCloseByItems()
+        Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, Minimum_MJ, Maximum_MJ) VALUES (1, @ID, 2, 5, 10)", IDProdukt)
+        ' A sent order of 4, of which 3 came already.
+        Dim ID = Core.NETCore.Objednavky.Dodavatele.Objednavka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDDodavatel, 1, 1.0)
+        Core.NETCore.Objednavky.Dodavatele.Objednavka.CreateItem(IDDodavatel, ID, IDSkupina, -1, 4)
+        Value("UPDATE OBJEDNAVKY SET Je_Odeslano=1 WHERE ID=@ID", ID)
+        Value("UPDATE OBJEDNAVKY_Polozky SET QTY_Finished=3 WHERE ID_Objednavka=@ID", ID)
+        Using F = OpenStock()
+            ' The whole sent order counts: 2 in stock and 4 ordered reach the minimum of 5.
+            SetClosing("140")
+            Click(F, "btnRefresh")
+            Assert.Null(GroupRow(F))
+            ' Only the 1 still to come counts: 2 and 1 are below the minimum.
+            SetClosing("141")
+            Click(F, "btnRefresh")
+            Assert.Equal(1.0, CDbl(GroupRow(F).Cells("MJObjednano").Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub orderwizard_TakesFromAnotherStoreFirstThroughTwoLinkedOrders()
+        SetClosing("140")
+        Dim IDSklad2 = CInt(Value("INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Stredisko, ID_Level, Number, Name, Archivace) VALUES (1, 1, N'T53', N'Test 053M sklad', 0); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, Minimum_MJ, Maximum_MJ) VALUES (1, @ID, 2, 5, 10)", IDProdukt)
+        Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, MJ_Rezervace, FIFO_Cena) VALUES (" & IDSklad2 & ", @ID, 8, 0, 90)", IDProdukt)
+        Using F = OpenStock()
+            Click(F, "btnRefresh")
+            Dim Store = GroupRow(F).ChildBands(1).Rows.Cast(Of UltraGridRow).Single
+            Assert.Equal(IDSklad2, CInt(Store.Cells("ID_Sklad").Value))
+            Find(Of Ixleza.Controls.IStandardOption)(F, "optNavrhDoMinima").Checked = True
+            Find(Of Ixleza.Controls.IStandardOption)(F, "optPrednostnePobocky").Checked = True
+            Click(F, "btnNavrh")
+            ' The other store has 8, enough for the 3 missing: the supplier gets nothing.
+            Assert.Equal(3.0, CDbl(Store.Cells("MJObjednat").Value))
+            Assert.True(IsDBNull(GroupRow(F).ChildBands(0).Rows(0).Cells("MJObjednat").Value))
+
+            Dialogs(Sub() Click(F, "btnVytvoritObjednavku"), Sub(d) d.DialogResult = DialogResult.Yes)
+            Dim C = Application.OpenForms.OfType(Of frmOrderManagerConfirmation).Single
+            Assert.Equal(0, Find(Of Ixleza.Controls.IListView)(C, "lstOrders").CheckedItems.Count)
+            Click(C, "BtnOK")
+
+            ' This store orders from the other one, which gets the same items as a customer order not to be ordered again.
+            Dim IDObjednavka = CInt(Value("SELECT ID FROM OBJEDNAVKY WHERE ID_Typ=2 AND Meziskladova=1 AND ID_SkladZdroj=@ID", IDSklad2))
+            Assert.Equal(1, CInt(Value("SELECT ID_Sklad FROM OBJEDNAVKY WHERE ID=@ID", IDObjednavka)))
+            Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", IDObjednavka)))
+            Dim IDOdberatel = CInt(Value("SELECT ID FROM OBJEDNAVKY WHERE ID_Typ=1 AND ID_Sklad=@ID", IDSklad2))
+            Assert.Equal(CStr(Value("SELECT Cislo_Objednavky FROM OBJEDNAVKY WHERE ID=@ID", IDObjednavka)), CStr(Value("SELECT Cislo_Objednavky_Odberatele FROM OBJEDNAVKY WHERE ID=@ID", IDOdberatel)))
+            Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", IDOdberatel)))
+            Assert.Equal(1, CInt(Value("SELECT Neobjednavat FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", IDOdberatel)))
         End Using
     End Sub
 End Class

@@ -85,10 +85,10 @@ Public Class frmOrderManagerConfirmation
                 Select Case ordr.OrderSource
                     Case OrderObjects.GenOrder.OrderSources.Supplier
                         Dim lie As Infragistics.Win.UltraWinListView.UltraListViewItem = New Infragistics.Win.UltraWinListView.UltraListViewItem(ordr.SeparationKey)
-                        lie.Value = NETCore.Partneri.Partner.Nazev(ordr.IDSupplier)
+                        lie.Value = Core.NETCore.Partneri.Partner.Nazev(ordr.IDSupplier)
                         Me.lstOrders.Items.Add(lie)
 
-                        lie.SubItems("Zkratka").Value = NETCore.Partneri.Partner.ZkratkaDodavatele(ordr.IDSupplier)
+                        lie.SubItems("Zkratka").Value = Core.NETCore.Partneri.Partner.ZkratkaDodavatele(ordr.IDSupplier)
                         lie.SubItems("CI1").Value = ordr.Items(0).CustomerInfo1
                         lie.SubItems("CI2").Value = ordr.Items(0).CustomerInfo2
                         lie.SubItems("CI3").Value = ordr.Items(0).CustomerInfo3
@@ -238,7 +238,7 @@ Public Class frmOrderManagerConfirmation
                     Dim supplierObj As OrderObjects.GenOrder = Me.GetOrder(Me.lstOrders.CheckedItems.Item(i).Key)
                     ' The price list and exchange rate come from the supplier and are stored on
                     ' the new order header.
-                    Dim iPricelist As Integer = NETCore.Partneri.Partner.IDCurrencyPriceList(supplierObj.IDSupplier)
+                    Dim iPricelist As Integer = Core.NETCore.Partneri.Partner.IDCurrencyPriceList(supplierObj.IDSupplier)
                     Dim exrRate As Double = ExchangeRates.GetExchnageRate2(CType(1, ExchangeRates.UsingTypes), iPricelist, supplierObj.IDSupplier).exRate
                     iIDOrdersNo = Dodavatele.Objednavka.Create(Core.CurrentConnection.GetCurrentSessionInfo, supplierObj.IDSupplier, iPricelist, exrRate, supplierObj.FullCustomerInfoText)
 
