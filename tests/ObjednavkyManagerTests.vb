@@ -44,6 +44,7 @@ Public Class ObjednavkyManagerTests
         Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt=@ID", IDProdukt)
         Value("DELETE FROM PROVOZOVNY_CIS_Sklady WHERE Name=N'Test 053M sklad'")
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'T053M-SVICKA'")
+        Value("DELETE FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@ID; DELETE FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID", IDDodavatel)
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", IDDodavatel)
     End Sub
 
@@ -216,5 +217,42 @@ Public Class ObjednavkyManagerTests
             Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", IDOdberatel)))
             Assert.Equal(1, CInt(Value("SELECT Neobjednavat FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", IDOdberatel)))
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The customer manager asks a supplier with an on-line service for its stock of the item
+    ''' (OnlineWSLoader): GALLENEX's stand-in (stubs/GallenexWS) answers 7 pieces of the supplier's code.
+    ''' </summary>
+    <Fact>
+    Public Sub orderwizardcustomers_ShowsTheSuppliersOnLineStock()
+        Dim Store = IO.Path.Combine(IO.Path.GetTempPath(), "ixleza-053m-" & Process.GetCurrentProcess.Id)
+        IO.Directory.CreateDirectory(Store)
+        IO.File.WriteAllText(IO.Path.Combine(Store, "ucty.txt"), "zak53;heslo53;T053M")
+        IO.File.WriteAllText(IO.Path.Combine(Store, "sklad.txt"), "3;T053M-SVICKA;7")
+        ' The same port for the whole run as the EDI tests use: the stand-in listens on one.
+        Dim Port = 20000 + (CInt(If(Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT"), "14330")) Mod 1000) * 4 + 1
+        GallenexWS.Server.Start(Port, Store)
+        Environment.SetEnvironmentVariable("IXLEZA_GALLENEX_URL", "http://127.0.0.1:" & Port & "/")
+        Value("INSERT INTO SYSTEM_Kontakty_Settings (IDPartner, IDStredisko, OnlineSupplierWS, OnlineSupplierWSType) VALUES (@ID, -1, 1, 5)", IDDodavatel)
+        Value("INSERT INTO SYSTEM_Kontakty_EDISettings (IDPartner, IDStredisko, OnlineWSConfiguration) VALUES (@ID, 1, N'<Configuration GallenexLogin=""zak53"" GallenexPassword=""heslo53""/>')", IDDodavatel)
+        Dim IDObjednavka = CInt(Value("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, Cislo_Objednavky, ID_Kontakt, ID_Prijemce, ID_Stredisko, ID_Sklad) VALUES (1, getdate(), N'T053M-ODB', @ID, -1, 1, 1); SELECT SCOPE_IDENTITY()", IDDodavatel))
+        Value("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, Mnozstvi, Mnozstvi_Dodano, Mnozstvi_Zruseno, Cena_MJ_PoSleve) VALUES (" & IDObjednavka & ", @ID, 2, 0, 0, 150)", IDProdukt)
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext)
+        Try
+            Using F As New frmOrderManagerCustomers
+                F.Show()
+                Application.DoEvents()
+                Click(F, "btnRefresh")
+                Dim Supplier = Find(Of UltraGrid)(F, "grd").Rows.Cast(Of UltraGridRow).Single.ChildBands(0).Rows.Cast(Of UltraGridRow).Single
+                Dim Till = Now.AddSeconds(15)
+                Do While Val(Supplier.Cells("SklademDodavatel").Value & "") = 0 AndAlso Now < Till
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                Loop
+                Assert.Equal(7.0, CDbl(Supplier.Cells("SklademDodavatel").Value))
+            End Using
+        Finally
+            IO.Directory.Delete(Store, True)
+        End Try
     End Sub
 End Class
