@@ -105,7 +105,7 @@ Public Class ObjednavkyManagerTests
 
     <Fact>
     Public Sub orderwizard_ProposesTheMinimumAndOrdersItFromTheSupplier()
-        SetClosing("140")
+        SetClosing("0")
         Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, Minimum_MJ, Maximum_MJ) VALUES (1, @ID, 2, 5, 10)", IDProdukt)
         Using F = OpenStock()
             Click(F, "btnRefresh")
@@ -176,11 +176,11 @@ Public Class ObjednavkyManagerTests
         Value("UPDATE OBJEDNAVKY_Polozky SET QTY_Finished=3 WHERE ID_Objednavka=@ID", ID)
         Using F = OpenStock()
             ' The whole sent order counts: 2 in stock and 4 ordered reach the minimum of 5.
-            SetClosing("140")
+            SetClosing("0")
             Click(F, "btnRefresh")
             Assert.Null(GroupRow(F))
             ' Only the 1 still to come counts: 2 and 1 are below the minimum.
-            SetClosing("141")
+            SetClosing("1")
             Click(F, "btnRefresh")
             Assert.Equal(1.0, CDbl(GroupRow(F).Cells("MJObjednano").Value))
         End Using
@@ -188,7 +188,7 @@ Public Class ObjednavkyManagerTests
 
     <Fact>
     Public Sub orderwizard_TakesFromAnotherStoreFirstThroughTwoLinkedOrders()
-        SetClosing("140")
+        SetClosing("0")
         Dim IDSklad2 = CInt(Value("INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Stredisko, ID_Level, Number, Name, Archivace) VALUES (1, 1, N'T53', N'Test 053M sklad', 0); SELECT SCOPE_IDENTITY()"))
         Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, Minimum_MJ, Maximum_MJ) VALUES (1, @ID, 2, 5, 10)", IDProdukt)
         Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, MJ_Rezervace, FIFO_Cena) VALUES (" & IDSklad2 & ", @ID, 8, 0, 90)", IDProdukt)

@@ -61,9 +61,9 @@ Partial Public Class [Global]
             [Default] = 0
             ByItems = 1
             ''' <summary>Objednano je cele mnozstvi odeslanych a nevyrizenych objednavek (manazer objednavek na sklad).</summary>
-            Packaging = 140
+            Packaging = [Default]
             ''' <summary>Objednano je jen to, co na odeslanych objednavkach zbyva dodat (objednano - dodano - zruseno).</summary>
-            Unpack = 141
+            Unpack = ByItems
         End Enum
 
         Public Class OrderSupplier
