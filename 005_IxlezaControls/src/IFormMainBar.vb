@@ -934,6 +934,7 @@ Public Class IFormMainBar
         ' Editor vydejky (052): rocni rozsah, jako posledni rok.
         Roky = LastYear
         Mount = Month
+        Tento_rok = ThisYear
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -91,4 +91,6 @@ Public Enum SearchOptions
     StringEquals = Exact
     ' Kontaktni centrum (016, frmContactCenter_Retail): obecne hledani, kdekoli v textu.
     adGeneral = Contains
+    ' Editor objednavky odberatele (053): bez hledani, jako StartWith.
+    Off = StartWith
 End Enum

@@ -391,7 +391,7 @@ Public Class Import_Polozky
 
                 Select Case objResponse.SupplierOrderStatus
                     Case InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse.OrderRequestResponseStatus.ERR
-                        UI.MsgboxTranslated("Při importu došlo k chybě: " & objResponse.ErrDesc, MsgBoxStyle.Exclamation, Nothing, "")
+                        Ixleza.Controls.UI.MsgboxTranslated("Při importu došlo k chybě: " & objResponse.ErrDesc, MsgBoxStyle.Exclamation, Nothing, "")
                     Case InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse.OrderRequestResponseStatus.OK
 
                         Dim Form As New Import_Result(objResponse)
@@ -401,7 +401,7 @@ Public Class Import_Polozky
                             Form = Nothing
                         End If
                     Case Else
-                        UI.MsgboxTranslated("Neznámá chyba.", MsgBoxStyle.Exclamation, Nothing, "")
+                        Ixleza.Controls.UI.MsgboxTranslated("Neznámá chyba.", MsgBoxStyle.Exclamation, Nothing, "")
                 End Select
 
 Ukonceni:
@@ -444,7 +444,7 @@ Ukonceni:
     Private Function ValidateForm() As Boolean
         ' Fails only when DataReadable is zero or False.
         If 0 - CtlDataSource1.DataReadable = 0 Then
-            UI.MsgboxTranslated("Není vybrán soubor nebo je prázdný", MsgBoxStyle.Exclamation, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated("Není vybrán soubor nebo je prázdný", MsgBoxStyle.Exclamation, Nothing, "")
             Return False
         End If
 

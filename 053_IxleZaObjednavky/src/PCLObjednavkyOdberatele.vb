@@ -48,7 +48,7 @@ Public Class PCLObjednavkyOdberatele
             ' 0.
             Add = IDObjednavka
 
-            Dim frm As New Objednavka_Odberatel(IDObjednavka)
+            Dim frm As New Objednavka_Odberatel(IDObjednavka, True)
             ' Outside the main window, a modal active form must own the new form as a dialog; with
             ' no active form it opens as an ownerless dialog.
             If (Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna()) Then

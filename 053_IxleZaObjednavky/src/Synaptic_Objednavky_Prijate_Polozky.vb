@@ -1031,7 +1031,7 @@ Public Class Synaptic_Objednavky_Prijate_Polozky
 
                                 oInfo.KodSkupiny = Skupina.KodSkupiny(iIDSkupina)
                                 oInfo.KodProduktu = Produkt.KodProduktu(iIDProdukt)
-                                oInfo.KodProduktuDodavatel = Partneri.Partner.ZkratkaDodavatele(iDodavatel)
+                                oInfo.KodProduktuDodavatel = Core.NETCore.Partneri.Partner.ZkratkaDodavatele(iDodavatel)
                                 oInfo.Znacka = Skupina.Znacka(iIDSkupina)
                                 oInfo.Nazev = Skupina.Nazev(iIDSkupina, False, False)
 
@@ -1039,7 +1039,7 @@ Public Class Synaptic_Objednavky_Prijate_Polozky
                                 oInfo.BarCodeText = oInfo.KodProduktu
 
                                 oInfo.Umisteni = Core.Printing.Labels.GetUmisteni(iIDProdukt)
-                                If Partneri.Partner.TisknoutCiziKodNaSkladovyStitek(iDodavatel) Then
+                                If Core.NETCore.Partneri.Partner.TisknoutCiziKodNaSkladovyStitek(iDodavatel) Then
                                     oInfo.KodCizi = CStr(Grd.Selected.Rows(iPocet).Cells("kod_Zbozi").Value)
                                 Else
                                     oInfo.KodCizi = ""
@@ -1047,7 +1047,7 @@ Public Class Synaptic_Objednavky_Prijate_Polozky
 
                                 oInfo.Datum = Core.Printing.Print.GenerateLabelCode(Now.Date)
 
-                                Dim DocumentSetting As Core.Setting.Structures.PrintDocumentSetting
+                                Dim DocumentSetting As Core.Shared.Setting.Structures.PrintDocumentSetting
                                 DocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(iIDTiskopis)
 
 
@@ -1100,7 +1100,7 @@ Public Class Synaptic_Objednavky_Prijate_Polozky
 
                             iIDTiskopis = selectedPrinter.IDTiskopis
                             sTiskarnaOdchozi = selectedPrinter.NazevTiskarny
-                            Dim DocumentSetting As Core.Setting.Structures.PrintDocumentSetting
+                            Dim DocumentSetting As Core.Shared.Setting.Structures.PrintDocumentSetting
                             DocumentSetting = Core.Setting.SettingForPrint.DocumentSetting(iIDTiskopis)
 
 

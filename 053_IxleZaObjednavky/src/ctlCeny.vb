@@ -576,7 +576,7 @@ Public Class ctlCeny
 
     Private Sub PrepocetDPH()
 
-        Select Case Core.Config.Global.Localization.CountryOptions.O.DocumentsCountryModel
+        Select Case Core.NETCore.Localization.CountryOptions.O.DocumentsCountryModel
             Case Core.Config.Global.Enums.CountryModel.Enabled_without_VAT_numbers
 
                 ' CInt rounds the VAT rate to a whole number before the calculation; for example,

@@ -811,6 +811,12 @@ Namespace Infragistics.Win.UltraWinListView
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return _base.Cast(Of UltraListViewItem).ToList.GetEnumerator
         End Function
+        ''' <summary>Sets the check box of every item.</summary>
+        Public Sub SetCheckState(state As CheckState)
+            For Each it As UltraListViewItem In _base
+                it.CheckState = state
+            Next
+        End Sub
     End Class
     Public Class SelectedItemsCollection
         Implements IEnumerable

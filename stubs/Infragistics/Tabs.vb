@@ -219,11 +219,10 @@ Namespace Infragistics.Win.UltraWinTabControl
         End Function
     End Class
 
-    Public Class SelectedTabChangedEventArgs : Inherits EventArgs
+    Public Class SelectedTabChangedEventArgs : Inherits TabEventArgs
         Public Sub New(tab As UltraTab, previous As UltraTab)
-            Me.Tab = tab : PreviousSelectedTab = previous
+            MyBase.New(tab) : PreviousSelectedTab = previous
         End Sub
-        Public ReadOnly Property Tab As UltraTab
         Public ReadOnly Property PreviousSelectedTab As UltraTab
     End Class
     Public Class SelectedTabChangingEventArgs : Inherits CancelEventArgs

@@ -123,6 +123,7 @@ Namespace Enums
         OsobniOdber = 10
         Stazena = 11
         Sklad_CRATE = 12
+        Programovani = 130
     End Enum
 
     ''' <summary>

@@ -304,6 +304,8 @@ Partial Public Class WSExchangeOrders
                 ErrorOnImport = 10
                 RequestProcessingError = 11
                 RejectedBySupplier = 12
+                ''' <summary>Chyba zapisu polozek (053 import polozek objednavky), jako _Err.</summary>
+                ERR = _Err
             End Enum
             Public Property SupplierOrderStatus As OrderRequestResponseStatus = OrderRequestResponseStatus._NA
             Public Property SupplierOrderNo As String = ""

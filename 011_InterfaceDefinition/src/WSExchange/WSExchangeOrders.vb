@@ -23,6 +23,8 @@ Partial Public Class WSExchangeOrders
             ReceivedBySystem = 1
             PartialFinished = 2
             Finished = 3
+            ''' <summary>Objednavka dosud nezpracovana, da se menit (053 zmena meny).</summary>
+            Editable = ReceivedBySystem
         End Enum
         Public ErrDesc As String = ""
         <Serializable()> Public Class OrderInfoItem

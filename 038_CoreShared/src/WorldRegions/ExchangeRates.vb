@@ -82,6 +82,8 @@ Public Class ExchangeRates
         Nakupni = BuyInvoice
         ' Kurz prodeje odberateli vydejky (052 frmZmenaKurzuVydejka).
         IntenalKurzHds = SellInvoice
+        ' Objednavky odberatelu (053 zmena kurzu): kurz prodeje.
+        Objednavky = SellInvoice
     End Enum
 
     ''' <summary>

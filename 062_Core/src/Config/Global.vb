@@ -185,6 +185,8 @@ Public Class [Global]
             CMSlovakia = 1
             Pl = 2
             RS = 3
+            ' Model, v nemz se DPH celkem pocita z cele castky bez DPH (053 ctlCeny), jako slovensky.
+            Enabled_without_VAT_numbers = CMSlovakia
         End Enum
     End Class
 End Class

@@ -9,6 +9,8 @@ Public Class ctlServiceItem
     Public Shadows Enum TypCeny
         Prodejni = 0
         Zadefinovan = 1
+        ''' <summary>Cena pro fyzickou osobu (053 sluzba objednavky), jako prodejni.</summary>
+        Fyzicka_osoba = Prodejni
     End Enum
 
     Public Event OnItemChange(ByVal NewID As Integer)

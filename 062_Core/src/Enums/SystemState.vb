@@ -37,5 +37,7 @@ Public Enum SystemState
     OnLine = AP_WORKING
     ''' <summary>Program normalne nastartoval (020 panel linek), jako AP_WORKING.</summary>
     NormalStart = AP_WORKING
+    ''' <summary>Program bezi (053 ctlCeny nacita prava k cenam jen v nem), jako AP_WORKING.</summary>
+    Production = AP_WORKING
 End Enum
 End Namespace

@@ -25,5 +25,10 @@ Public Enum RecordTypes
     _CeníkPoložky = 37
     ''' <summary>Skladova prijemka (009, DOKLADY_Prijemky).</summary>
     Prijemka = 90
+    ''' <summary>Objednavka odberatele a jeji polozka (053); polozka vydaneho dokladu.</summary>
+    Objednavka_Odberatel = 130
+    Objednavky_Polozka = 131
+    ItemOfOrder = 131
+    Doklady_Vydane_Polozky = 3
 End Enum
 End Namespace

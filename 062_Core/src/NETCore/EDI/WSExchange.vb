@@ -1,5 +1,5 @@
 Namespace NETCore.EDI
 ''' <summary>Vymena objednavek s dodavatelem (frmOveritObjednavky ji zaklada pro overeni polozek).</summary>
-Public Class WSExchange
+Partial Public Class WSExchange
 End Class
 End Namespace

@@ -19,6 +19,12 @@ Partial Public Class UI
             RaiseEvent PublicEventRaised(IDEvent, Enums.EventReceiveType.Fire)
         End Sub
 
+        ''' <summary>Udalost jen uzivatelum Users (053 prevzeti polozek e-shopu); prazdny seznam s JenUzivatelum nikomu.</summary>
+        Public Shared Sub AddEvent(ByVal IDEvent As Enums.Events, ByVal Users As List(Of Integer), ByVal JenUzivatelum As Boolean)
+            If JenUzivatelum AndAlso (Users Is Nothing OrElse Users.Count = 0) Then Exit Sub
+            AddEvent(IDEvent, Users)
+        End Sub
+
     End Class
 End Class
 End Namespace

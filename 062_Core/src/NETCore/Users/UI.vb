@@ -116,5 +116,10 @@ Public Class UI
         Return PriceAreas.UI.Vyber(Ixleza.Controls.TSaver.TranslateObject("Uživatelé"), "SELECT ID, Uzivatel FROM v_UZIVATELE_Seznam ORDER BY Uzivatel", -1)
     End Function
 
+
+    ''' <summary>Uzivatele strediska IDStredisko, kterym patri zpravy daneho druhu (053 prevzeti polozek e-shopu skladniky).</summary>
+    Public Shared Function GetMessageRecipientsByBranch(ByVal IDStredisko As Integer, ByVal Druh As Communicator.Enums.MessageType) As List(Of Integer)
+        Return Global.Core.Shared.Uzivatele.UI.GetMessageRecipientsByBranch(IDStredisko)
+    End Function
 End Class
 End Namespace

@@ -7,5 +7,8 @@ Public Enum PocetKopiiProTisk
     Rucne = 3
     Definovano_v_sestave = 4
     StejneProdukty = 5
+    ''' <summary>Jedna kopie; kopie podle mnozstvi polozky (053 stitky objednavky).</summary>
+    _1Kopie = Jedna
+    _PodleStavuSkladu = PodleKusu
 End Enum
 End Namespace

@@ -50,5 +50,10 @@ Public Class WelcomePage
     Public Shared Function OnEnterSearchFullText(ByVal IDUzivatel As Integer) As Boolean
         Return UserInterface.Hodnota(SET_OnEnterSearchFullText, IDUzivatel)
     End Function
+
+    ''' <summary>Otevirat formulare uvnitr hlavniho okna, jak to nastavil prihlaseny uzivatel.</summary>
+    Public Shared Function OtevritFormularUvnitrHlavnihoOkna() As Boolean
+        Return OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID)
+    End Function
 End Class
 End Namespace

@@ -5,5 +5,7 @@ Public Enum RecordChangeValueType
     Cislo = 1
     ''' <summary>Druh prijmu prijemky (009), zapisovany jako text.</summary>
     DruhPrijmu = 90
+    ''' <summary>Cislo (053 ctlCeny).</summary>
+    Numeric = Cislo
 End Enum
 End Namespace

@@ -5,5 +5,8 @@ Public Enum RecordChangeTypes
     Changed = 2
     Deleted = 3
     Delete = Deleted
+    ''' <summary>Uprava zaznamu, jak ji jmenuje 053.</summary>
+    Modifikace = Changed
+    Update = Changed
 End Enum
 End Namespace

@@ -160,6 +160,10 @@ Namespace NETCore.Doklady.Vydane.Enums
         Vydejka = 60
         ''' <summary>Polozka vydejky prevzata z objednavky; edituje se jako zbozi.</summary>
         PolozkaObjednavky = 61
+        ''' <summary>Polozka zbozi objednavky odberatele (053 Add_Polozka, ctlCeny); katalogova polozka bez skladove karty.</summary>
+        Produkt = Zbozi
+        Material = Zbozi
+        Katalogovy = 130
     End Enum
 
     ''' <summary>Smer pohybu polozky dokladu (DOKLADY_Polozky.ID_DruhPohybu): prijem 1 (zaloha), vydej 2.</summary>

@@ -83,5 +83,9 @@ Public Enum Events
     phoneStartHandling = 308
     phonePhoneSettingsChanged = 309
     NETCOM_PHONELOG_ShowLastsCalls = 310
+    ''' <summary>Objednavka odberatele pridana k rychle expedici; polozky e-shopu k prevzeti zmeneny, prevzaty (053).</summary>
+    CustomerOrderAddingToQuickRelease = 130
+    evTransitionItemsEshopChange = 131
+    evTransitionItemsEshopAccept = 132
 End Enum
 End Namespace

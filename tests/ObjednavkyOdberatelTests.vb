@@ -1,0 +1,193 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+Imports IxleZa.Objednavky
+
+''' <summary>
+''' 053's customer order editor (Objednavka_Odberatel) as the program opens it: through
+''' PCLObjednavkyOdberatele, which MapClasses hands to Core, from the customer order list's Add and
+''' Edit; its items (Add_Polozka) and the item import from a file (Import_Polozky).
+''' </summary>
+<Collection("Start")>
+Public Class ObjednavkyOdberatelTests
+    Implements IDisposable
+
+    Private ReadOnly IDOdberatel As Integer
+    Private ReadOnly IDSkupina As Integer
+    Private ReadOnly IDProdukt As Integer
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        ' As MapClasses does.
+        Core.NETCore.Partneri.Partner.SetNew(Ixleza.Partneri.PCLInterface_Partneri.GetNew)
+        Core.NETCore.Objednavky.Odberatele.Objednavka.SetNew(PCLObjednavkyOdberatele.GetInterface)
+        IDOdberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeOdberatel) VALUES (N'Test 053 Zákazník', 1); SELECT SCOPE_IDENTITY()"))
+        IDSkupina = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, ID_Level, Archivace) VALUES (N'T053-SVICKA', N'T53BRAND', 1, 0); SELECT SCOPE_IDENTITY()"))
+        IDProdukt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent, ID_Level, Archivace) VALUES (N'T053-SVICKA', @ID, 2, 0); SELECT SCOPE_IDENTITY()", IDSkupina))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Assembly Is GetType(PCLUI).Assembly).ToList
+            f.Dispose()
+        Next
+        Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka IN (SELECT ID FROM OBJEDNAVKY WHERE ID_Kontakt=@ID); DELETE FROM OBJEDNAVKY WHERE ID_Kontakt=@ID", IDOdberatel)
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'T053-SVICKA'")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", IDOdberatel)
+    End Sub
+
+#Region "Helpers"
+    Private Shared Sub ClickTool(Owner As Control, Key As String)
+        Dim Bar = DirectCast(Owner.GetType.GetProperty("UltraToolbarsManager1", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Owner), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+        GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Runs Action; each modal window that opens meanwhile is handed once to Handle.</summary>
+    Private Shared Sub Dialogs(Action As Action, Handle As Action(Of Form))
+        Dim Seen As New HashSet(Of Form)
+        Using Tick As New Timer With {.Interval = 150}
+            AddHandler Tick.Tick, Sub()
+                                      Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                      If f Is Nothing OrElse Seen.Contains(f) Then Return
+                                      Seen.Add(f)
+                                      f.BeginInvoke(New MethodInvoker(Sub() Handle(f)))
+                                  End Sub
+            Tick.Start()
+            Action()
+            Tick.Stop()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action, which opens the order editor, and hands the editor to Work: as a dialog when
+    ''' it opens modal, else once Action returns. Other dialogs meanwhile go to Other.
+    ''' </summary>
+    Private Shared Sub Editor(Action As Action, Work As Action(Of Objednavka_Odberatel), Optional Other As Action(Of Form) = Nothing)
+        Dim Done As Boolean = False
+        Dialogs(Action, Sub(f)
+                            If TypeOf f Is Objednavka_Odberatel Then
+                                Done = True
+                                Work(DirectCast(f, Objednavka_Odberatel))
+                            ElseIf Other IsNot Nothing Then
+                                Other(f)
+                            End If
+                        End Sub)
+        If Not Done Then
+            Dim E = Application.OpenForms.OfType(Of Objednavka_Odberatel).Last
+            Dialogs(Sub() Work(E), Sub(f) If Other IsNot Nothing AndAlso Not TypeOf f Is Objednavka_Odberatel Then Other(f))
+        End If
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Items(E As Objednavka_Odberatel) As Synaptic_Objednavky_Prijate_Polozky
+        Return Find(Of Synaptic_Objednavky_Prijate_Polozky)(E, "Synaptic_Objednavky_Prijate_Polozky1")
+    End Function
+
+    ''' <summary>Fills the item dialog with Quantity of the test product, unless it holds one already, and confirms it.</summary>
+    Private Sub Polozka(D As Form, Quantity As Double)
+        Dim P = Find(Of Core.ctlProductGroup)(D, "CtlProductGroup1")
+        If P.IDPodprodukt < 1 Then P.IDPodprodukt = IDProdukt
+        Find(Of Ixleza.Controls.INumericEditor)(D, "nmeMnozstvi").Value = Quantity
+        Find(Of Button)(D, "BtnOK").PerformClick()
+    End Sub
+
+    Private Function Orders() As List(Of Integer)
+        Dim r As New List(Of Integer)
+        Using cn = Core.NETCore.Database.Connection, cm As New Data.SqlClient.SqlCommand("SELECT ID FROM OBJEDNAVKY WHERE ID_Typ=1 AND ID_Kontakt=@ID ORDER BY ID", cn)
+            cm.Parameters.AddWithValue("@ID", IDOdberatel)
+            Using rd = cm.ExecuteReader
+                While rd.Read
+                    r.Add(CInt(rd(0)))
+                End While
+            End Using
+        End Using
+        Return r
+    End Function
+
+    ''' <summary>Adds an order from the customer order list (OBJED_ODBER) filtered to the test customer; Work fills the editor.</summary>
+    Private Sub AddFromList(Work As Action(Of Objednavka_Odberatel), Optional Other As Action(Of Form) = Nothing)
+        Using L As New frmList_ObjednavkyPrijate
+            L.Show()
+            Application.DoEvents()
+            Dim C = Find(Of ctlObjednavky)(L, "CtlObjednavkyOdberatele21")
+            C.IDOdberatel = IDOdberatel
+            Editor(Sub() ClickTool(C, "Add"), Work, Other)
+        End Using
+    End Sub
+#End Region
+
+    <Fact>
+    Public Sub OBJED_ODBER_NewOrderWithItemsSavedReopenedAndEdited()
+        AddFromList(Sub(E)
+                        Dialogs(Sub() ClickTool(Items(E), "Add"), Sub(D) Polozka(D, 3))
+                        Find(Of Ixleza.Controls.ITextEditor)(E, "TxtObjedOdberatel").Text = "T053-ZAK-1"
+                        Find(Of Button)(E, "BtnOK").PerformClick()
+                    End Sub)
+        Dim ID = Orders.Single
+        Assert.Equal("T053-ZAK-1", CStr(Value("SELECT Cislo_Objednavky_Odberatele FROM OBJEDNAVKY WHERE ID=@ID", ID)))
+        Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID AND ID_Produkt=" & IDProdukt, ID)))
+
+        ' Reopened as the list's Edit and the other parts do, the item edited to 5.
+        Editor(Sub() Core.NETCore.Objednavky.Odberatele.Objednavka.GetInterface.Open(ID),
+               Sub(E)
+                   Dim Grid = Items(E).Grd
+                   Dim Till = Now.AddSeconds(10)
+                   Do While Grid.Rows.Count = 0 AndAlso Now < Till
+                       Application.DoEvents()
+                   Loop
+                   Grid.Rows(0).Selected = True
+                   Dialogs(Sub() ClickTool(Items(E), "Edit"), Sub(D) Polozka(D, 5))
+                   Find(Of Button)(E, "BtnOK").PerformClick()
+               End Sub)
+        Assert.Equal(5.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
+    End Sub
+
+    <Fact>
+    Public Sub OBJED_ODBER_CancelledNewOrderIsDeleted()
+        AddFromList(Sub(E) Find(Of Button)(E, "BtnStorno").PerformClick())
+        Assert.Empty(Orders)
+    End Sub
+
+    <Fact>
+    Public Sub OBJED_ODBER_ItemsImportedFromAFile()
+        Dim Soubor = System.IO.Path.Combine(System.IO.Path.GetTempPath, "obj053-" & Diagnostics.Process.GetCurrentProcess.Id & ".csv")
+        ' The second line's part is in no group: it is reported, not imported.
+        System.IO.File.WriteAllText(Soubor, "Kod;Znacka;Pocet" & vbCrLf & "T053-SVICKA;T53BRAND;4" & vbCrLf & "T053-NENI;T53BRAND;2" & vbCrLf, Text.Encoding.UTF8)
+        Dim Vysledek As String = Nothing
+        Try
+            AddFromList(Sub(E)
+                            Dialogs(Sub() ClickTool(Items(E), "Import"),
+                                    Sub(D)
+                                        If TypeOf D Is Import_Polozky Then
+                                            Find(Of Core.ctlDataSource)(D, "CtlDataSource1").SelectDataFile(Soubor, "", Core.ctlDataSource.ImportType.CSV)
+                                            For Each m In {"cbo_CisloDodavatele:Kod", "cboDodavatelZnacka:Znacka", "cbo_Mnozstvi:Pocet"}
+                                                Dim Combo = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(D, m.Split(":"c)(0))
+                                                Combo.SelectedIndex = Combo.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) i.DisplayText = m.Split(":"c)(1))
+                                            Next
+                                            Find(Of Button)(D, "BtnStart").PerformClick()
+                                        ElseIf TypeOf D Is Import_Result Then
+                                            Vysledek = Find(Of Label)(D, "lblSouhrn").Text
+                                            D.Close()
+                                        Else
+                                            ' The file dialog the import opens first.
+                                            D.DialogResult = DialogResult.Cancel
+                                        End If
+                                    End Sub)
+                            Find(Of Button)(E, "BtnOK").PerformClick()
+                        End Sub)
+        Finally
+            System.IO.File.Delete(Soubor)
+        End Try
+        Assert.EndsWith("1 / 2", Vysledek)
+        Dim ID = Orders.Single
+        Assert.Equal(4.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID AND ID_Produkt=" & IDProdukt, ID)))
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
+    End Sub
+End Class
