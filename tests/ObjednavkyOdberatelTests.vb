@@ -16,6 +16,7 @@ Public Class ObjednavkyOdberatelTests
     Private ReadOnly IDOdberatel As Integer
     Private ReadOnly IDSkupina As Integer
     Private ReadOnly IDProdukt As Integer
+    Private ReadOnly IDDoprava As Integer
     Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
 
     Public Sub New(Fixture As StartFixture)
@@ -23,12 +24,15 @@ Public Class ObjednavkyOdberatelTests
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
         Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
         Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.CoreProperties.CoreInfo.State = Core.Enums.SystemState.AP_WORKING
         ' As MapClasses does.
         Core.NETCore.Partneri.Partner.SetNew(Ixleza.Partneri.PCLInterface_Partneri.GetNew)
         Core.NETCore.Objednavky.Odberatele.Objednavka.SetNew(PCLObjednavkyOdberatele.GetInterface)
         IDOdberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeOdberatel) VALUES (N'Test 053 Zákazník', 1); SELECT SCOPE_IDENTITY()"))
+        ' The editor offers the firm's transport services.
+        IDDoprava = CInt(Value("INSERT INTO DOPRAVA_CIS_SkupinyDoprav (NazevDopravy, Zakazat) VALUES (N'Test 053 doprava', 0); SELECT SCOPE_IDENTITY()"))
         IDSkupina = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, ID_Level, Archivace) VALUES (N'T053-SVICKA', N'T53BRAND', 1, 0); SELECT SCOPE_IDENTITY()"))
-        IDProdukt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent, ID_Level, Archivace) VALUES (N'T053-SVICKA', @ID, 2, 0); SELECT SCOPE_IDENTITY()", IDSkupina))
+        IDProdukt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent, ID_Level, Archivace) VALUES (N'T053-SVICKA-P', @ID, 2, 0); SELECT SCOPE_IDENTITY()", IDSkupina))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -37,8 +41,9 @@ Public Class ObjednavkyOdberatelTests
             f.Dispose()
         Next
         Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka IN (SELECT ID FROM OBJEDNAVKY WHERE ID_Kontakt=@ID); DELETE FROM OBJEDNAVKY WHERE ID_Kontakt=@ID", IDOdberatel)
-        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'T053-SVICKA'")
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'T053-SVICKA%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", IDOdberatel)
+        Value("DELETE FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@ID", IDDoprava)
     End Sub
 
 #Region "Helpers"
@@ -50,7 +55,7 @@ Public Class ObjednavkyOdberatelTests
 
     ''' <summary>Runs Action; each modal window that opens meanwhile is handed once to Handle.</summary>
     Private Shared Sub Dialogs(Action As Action, Handle As Action(Of Form))
-        Dim Seen As New HashSet(Of Form)
+        Dim Seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
         Using Tick As New Timer With {.Interval = 150}
             AddHandler Tick.Tick, Sub()
                                       Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
@@ -64,24 +69,12 @@ Public Class ObjednavkyOdberatelTests
         End Using
     End Sub
 
-    ''' <summary>
-    ''' Runs Action, which opens the order editor, and hands the editor to Work: as a dialog when
-    ''' it opens modal, else once Action returns. Other dialogs meanwhile go to Other.
-    ''' </summary>
-    Private Shared Sub Editor(Action As Action, Work As Action(Of Objednavka_Odberatel), Optional Other As Action(Of Form) = Nothing)
+    ''' <summary>Runs Action, which opens the order editor, and hands the editor to Work (as a dialog when it opens modal).</summary>
+    Private Shared Sub Editor(Action As Action, Work As Action(Of Objednavka_Odberatel))
         Dim Done As Boolean = False
-        Dialogs(Action, Sub(f)
-                            If TypeOf f Is Objednavka_Odberatel Then
-                                Done = True
-                                Work(DirectCast(f, Objednavka_Odberatel))
-                            ElseIf Other IsNot Nothing Then
-                                Other(f)
-                            End If
-                        End Sub)
-        If Not Done Then
-            Dim E = Application.OpenForms.OfType(Of Objednavka_Odberatel).Last
-            Dialogs(Sub() Work(E), Sub(f) If Other IsNot Nothing AndAlso Not TypeOf f Is Objednavka_Odberatel Then Other(f))
-        End If
+        Dialogs(Action, Sub(f) If TypeOf f Is Objednavka_Odberatel Then Done = True : Work(DirectCast(f, Objednavka_Odberatel)))
+        ' Opened beside an active window, the editor is not modal.
+        If Not Done Then Work(Application.OpenForms.OfType(Of Objednavka_Odberatel).Last)
         Application.DoEvents()
     End Sub
 
@@ -89,10 +82,13 @@ Public Class ObjednavkyOdberatelTests
         Return Find(Of Synaptic_Objednavky_Prijate_Polozky)(E, "Synaptic_Objednavky_Prijate_Polozky1")
     End Function
 
-    ''' <summary>Fills the item dialog with Quantity of the test product, unless it holds one already, and confirms it.</summary>
+    ''' <summary>Fills the item dialog with Quantity of the test product, found by its code unless it holds one already, and confirms it.</summary>
     Private Sub Polozka(D As Form, Quantity As Double)
         Dim P = Find(Of Core.ctlProductGroup)(D, "CtlProductGroup1")
-        If P.IDPodprodukt < 1 Then P.IDPodprodukt = IDProdukt
+        If P.IDPodprodukt < 1 Then
+            P.GroupCode = "T053-SVICKA-P"
+            P.Hledat()
+        End If
         Find(Of Ixleza.Controls.INumericEditor)(D, "nmeMnozstvi").Value = Quantity
         Find(Of Button)(D, "BtnOK").PerformClick()
     End Sub
@@ -111,13 +107,13 @@ Public Class ObjednavkyOdberatelTests
     End Function
 
     ''' <summary>Adds an order from the customer order list (OBJED_ODBER) filtered to the test customer; Work fills the editor.</summary>
-    Private Sub AddFromList(Work As Action(Of Objednavka_Odberatel), Optional Other As Action(Of Form) = Nothing)
+    Private Sub AddFromList(Work As Action(Of Objednavka_Odberatel))
         Using L As New frmList_ObjednavkyPrijate
             L.Show()
             Application.DoEvents()
             Dim C = Find(Of ctlObjednavky)(L, "CtlObjednavkyOdberatele21")
             C.IDOdberatel = IDOdberatel
-            Editor(Sub() ClickTool(C, "Add"), Work, Other)
+            Editor(Sub() ClickTool(C, "Add"), Work)
         End Using
     End Sub
 #End Region
@@ -136,7 +132,7 @@ Public Class ObjednavkyOdberatelTests
         ' Reopened as the list's Edit and the other parts do, the item edited to 5.
         Editor(Sub() Core.NETCore.Objednavky.Odberatele.Objednavka.GetInterface.Open(ID),
                Sub(E)
-                   Dim Grid = Items(E).Grd
+                   Dim Grid = Find(Of UltraGrid)(Items(E), "Grd")
                    Dim Till = Now.AddSeconds(10)
                    Do While Grid.Rows.Count = 0 AndAlso Now < Till
                        Application.DoEvents()

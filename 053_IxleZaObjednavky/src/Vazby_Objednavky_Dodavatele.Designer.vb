@@ -3,6 +3,7 @@ Imports Infragistics.Win.UltraWinToolbars
 Imports Ixleza.Controls
 Imports Ixleza.Controls.UI
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Vazby_Objednavky_Dodavatele
     Inherits System.Windows.Forms.UserControl
 

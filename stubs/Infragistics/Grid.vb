@@ -763,7 +763,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub Apply()
             If Shown Is Nothing Then Return
             Shown.Visible = Not _hidden
-            If _width >= 0 Then Shown.Width = Math.Max(2, _width)
+            If _width >= 0 Then Shown.Width = Math.Max(Shown.MinimumWidth, _width)
             Shown.DefaultCellStyle.Format = _format
             If _formatInfo IsNot Nothing Then Shown.DefaultCellStyle.FormatProvider = _formatInfo
             Shown.ReadOnly = (_activation <> Activation.AllowEdit)

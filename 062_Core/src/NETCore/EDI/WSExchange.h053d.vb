@@ -44,7 +44,7 @@ Partial Public Class WSExchange
                     Cena = [Shared].NETCore.Ceny.Prodejni.Zakaznika.Cena(IDKontakt, IDPrijemce, IDProdukt, False).CenaProdejni
                 End If
                 Dim IDKarta As Integer = [Shared].NETCore.Sklad.SkladoveKarty.Karta.GetID(IDProdukt, Session.IDSklad)
-                Dim IDPolozka As Integer = Objednavky.Odberatele.Objednavka.CreateItem_NEW(IDObjednavka, IDProdukt, IDKarta, -1, Kod, Item.Qty, 0, 0, Cena, Cena, Cena, Cena, 0, Item.CustomerProductCode, Item.CustomerProductBrand, Item.CustomerOrderNum, False, Nothing, False)
+                Dim IDPolozka As Integer = Objednavky.Odberatele.Objednavka.CreateItem_NEW(IDObjednavka, IDProdukt, IDKarta, -1, Kod, Item.Qty, 0, 0, Cena, Cena, Cena, Cena, 0, Item.CustomerProductCode, Item.CustomerProductBrand, Item.CustomerOrderNum, False, New InterfaceDefinition.RALMETEC.SearchHistoryItemDescriptor("", ""), False)
                 If IDPolozka > 0 Then
                     Item.ItemState = InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem.ItemStates.OK
                     Item.SupplierCommitedQty = Item.Qty
