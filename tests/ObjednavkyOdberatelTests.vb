@@ -186,4 +186,50 @@ Public Class ObjednavkyOdberatelTests
         Assert.Equal(4.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID AND ID_Produkt=" & IDProdukt, ID)))
         Assert.Equal(1, CInt(Value("SELECT count(*) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
     End Sub
+
+    ''' <summary>An order of the test customer with one item of 2 pieces at 100 in the order's foreign currency, made by Core.</summary>
+    Private Function OrderWithItem() As Integer
+        Dim ID = Core.NETCore.Objednavky.Odberatele.Objednavka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDOdberatel)
+        Core.[Shared].Objednavky.Odberatele.Objednavka.CreateItem_NEW(ID, IDProdukt, -1, -1, "T053 položka", 2, 0, 0, 100, 121, 100, 121, 0, "", "", "", False, New InterfaceDefinition.RALMETEC.SearchHistoryItemDescriptor("", ""), False)
+        Return ID
+    End Function
+
+    <Fact>
+    Public Sub OBJED_ODBER_RateChangeKeepsForeignPricesAndRecalculatesTheItems()
+        Dim ID = OrderWithItem()
+        Editor(Sub() Core.NETCore.Objednavky.Odberatele.Objednavka.GetInterface.Open(ID),
+               Sub(E)
+                   Dialogs(Sub() Find(Of Button)(E, "UltraButton1").PerformClick(),
+                           Sub(D)
+                               Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(D, "cboMenaNova").Value = 2
+                               Find(Of Ixleza.Controls.INumericEditor)(D, "nm_Kurz2").Value = 25
+                               Find(Of RadioButton)(D, "optPonechatCizi").Checked = True
+                               Find(Of Button)(D, "BtnOK").PerformClick()
+                           End Sub)
+                   Find(Of Button)(E, "BtnStorno").PerformClick()
+               End Sub)
+        Assert.Equal({2.0, 25.0}, {CDbl(Value("SELECT ID_MenaCizi FROM OBJEDNAVKY WHERE ID=@ID", ID)), CDbl(Value("SELECT Kurz FROM OBJEDNAVKY WHERE ID=@ID", ID))})
+        ' 100 in the foreign currency stays; at 25 the item's price is 2 500 and its total 5 000.
+        Assert.Equal({100.0, 2500.0, 5000.0}, {CDbl(Value("SELECT Cena_MJ_Cizi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)), CDbl(Value("SELECT Cena_MJ FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)), CDbl(Value("SELECT Cena_Celkem FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID))})
+    End Sub
+
+    <Fact>
+    Public Sub OBJED_ODBER_RateOfAnOrderWithDeliveredGoodsStays()
+        Dim ID = OrderWithItem()
+        Value("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Dodano=1 WHERE ID_Objednavka=@ID", ID)
+        Dim Kurz = CDbl(Value("SELECT Kurz FROM OBJEDNAVKY WHERE ID=@ID", ID))
+        Dim Shown As String = Nothing
+        Editor(Sub() Core.NETCore.Objednavky.Odberatele.Objednavka.GetInterface.Open(ID),
+               Sub(E)
+                   Dialogs(Sub() Find(Of Button)(E, "UltraButton1").PerformClick(),
+                           Sub(D)
+                               Shown = D.GetType.Name
+                               D.Close()
+                           End Sub)
+                   Find(Of Button)(E, "BtnStorno").PerformClick()
+               End Sub)
+        ' "Objednávka je již částečně nebo kompletně zpracovaná ..." instead of the rate dialog.
+        Assert.Contains("MessageBox", Shown)
+        Assert.Equal(Kurz, CDbl(Value("SELECT Kurz FROM OBJEDNAVKY WHERE ID=@ID", ID)))
+    End Sub
 End Class
