@@ -1,5 +1,5 @@
 Namespace NETCore.EDI
 ''' <summary>Vymena objednavek s dodavatelem (frmOveritObjednavky ji zaklada pro overeni polozek).</summary>
-Partial Public Class WSExchange
+Public Class WSExchange
 End Class
 End Namespace
