@@ -936,6 +936,7 @@ Public Class IFormMainBar
         Mount = Month
         ' Autorizace uvolneni (020 dpReleaseAuthorizeForm): letosni rok.
         Current_Year = ThisYear
+        Tento_rok = ThisYear
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

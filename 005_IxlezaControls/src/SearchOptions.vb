@@ -94,4 +94,6 @@ Public Enum SearchOptions
     ' Autorizace uvolneni (020 dpReleaseAuthorizeForm): rozsah datumu, hleda jako DateRange.
     Date_From_To = StartWith
     StartsWith = StartWith
+    ' Editor objednavky odberatele (053): bez hledani, jako StartWith.
+    Off = StartWith
 End Enum

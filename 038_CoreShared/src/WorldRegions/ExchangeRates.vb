@@ -88,6 +88,8 @@ Public Class ExchangeRates
         usBuy = BuyInvoice
         BuyRate = BuyInvoice
         KurzNaNakup = BuyInvoice
+        ' Objednavky odberatelu (053 zmena kurzu): kurz prodeje.
+        Objednavky = SellInvoice
     End Enum
 
     ''' <summary>
