@@ -14,10 +14,6 @@ GO
 ALTER TABLE OBJEDNAVKY_Polozky ADD QTY_Canceled float NULL
 GO
 
--- The further customer information of an order item (the customer manager splits orders by it).
-ALTER TABLE OBJEDNAVKY_Polozky ADD CustomerInfo2 nvarchar(50) NULL, CustomerInfo3 nvarchar(50) NULL
-GO
-
 -- Whether the supplier answers on-line stock queries, and by which service (OnLine.Suppliers).
 ALTER TABLE SYSTEM_Kontakty_Settings ADD OnlineSupplierWS int NULL, OnlineSupplierWSType int NULL
 GO
