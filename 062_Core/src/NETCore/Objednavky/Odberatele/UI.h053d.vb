@@ -1,15 +1,6 @@
 Namespace NETCore.Objednavky.Odberatele
 Partial Public Class UI
 
-    ''' <summary>Naplni seznam stavu zpracovani polozky objednavky (OBJEDNAVKY_Polozky.WorkStateID) a vybere Selected.</summary>
-    Public Shared Sub FillListOfOrderWorkStates(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer)
-        Dim Polozky As New List(Of KeyValuePair(Of Integer, String))
-        Polozky.Add(New KeyValuePair(Of Integer, String)(0, "Nezpracováno"))
-        Polozky.Add(New KeyValuePair(Of Integer, String)(1, "Zpracovává se"))
-        Polozky.Add(New KeyValuePair(Of Integer, String)(2, "Zpracováno"))
-        Ciselniky.UI.FillCombo(Cbo, Polozky, Selected)
-    End Sub
-
     ''' <summary>
     ''' Naplni seznam dokladu, do nichz se objednavka realizuje (OBJEDNAVKY.FinalDocumentType: dodaci list,
     ''' paragon, faktura) a vybere Selected.
