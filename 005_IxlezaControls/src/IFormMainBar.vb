@@ -934,6 +934,10 @@ Public Class IFormMainBar
         ' Editor vydejky (052): rocni rozsah, jako posledni rok.
         Roky = LastYear
         Mount = Month
+        ' Jmena rozsahu z designeru editoru a prehledu vydanych dokladu (052).
+        This_Year = ThisYear
+        CurrentWeekDays = ThisWeek
+        MonthStart = CurrentMonth
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

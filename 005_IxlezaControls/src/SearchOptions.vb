@@ -91,4 +91,6 @@ Public Enum SearchOptions
     StringEquals = Exact
     ' Kontaktni centrum (016, frmContactCenter_Retail): obecne hledani, kdekoli v textu.
     adGeneral = Contains
+    ' Pohledavka mimo system (052): hledani podle ID dokladu, presne.
+    ID = Exact
 End Enum

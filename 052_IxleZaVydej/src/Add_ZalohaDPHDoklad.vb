@@ -3,6 +3,7 @@ Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win.UltraWinToolbars
 
 Imports Core.Enums
+Imports Core.[Shared].Database
 Imports Core.NETCore
 
 

@@ -16,7 +16,7 @@ Partial Public Class Doklad_FakturaZalohova
     Private IsReadOnly As Boolean = False
     Private iIDKontakt As Integer = -1
 
-    Public Sub New(ByVal ID As Integer, ByVal AddNewMode As Boolean, ByVal IDKontakt As Integer)
+    Public Sub New(ByVal ID As Integer, ByVal AddNewMode As Boolean, Optional ByVal IDKontakt As Integer = -1)
 
         ' Provede volání nutné pro Návrháře Windows Forms.
         InitializeComponent()

@@ -153,9 +153,9 @@ Partial Class Doklad_PohledavkaMimoIS
         Me.FilesView2 = New Core.FilesView
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.UltraTabPageControl6 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-        Me.CtlOdberatel2 = New Ixleza.Ciselniky.Partners.ctlOdberatel
+        Me.CtlOdberatel2 = New IxleZa.Vydej.ctlOdberatel
         Me.UltraTabPageControl8 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-        Me.CtlPrijemce2 = New Ixleza.Ciselniky.Partners.ctlPrijemce
+        Me.CtlPrijemce2 = New IxleZa.Vydej.ctlPrijemce
         Me.TextBox3 = New System.Windows.Forms.TextBox
         Me.InfoLabel1 = New Core.InfoLabel
         Me.UltraNumericEditor1 = New Infragistics.Win.UltraWinEditors.UltraNumericEditor
@@ -1322,7 +1322,7 @@ Partial Class Doklad_PohledavkaMimoIS
         Me.CtlOdberatel2.Name = "CtlOdberatel2"
         Me.CtlOdberatel2.Size = New System.Drawing.Size(449, 169)
         Me.CtlOdberatel2.TabIndex = 0
-        Me.CtlOdberatel2.Table = Ixleza.Ciselniky.Partners.ctlOdberatel.TableEnum.DOKLADY
+        Me.CtlOdberatel2.Table = IxleZa.Vydej.ctlOdberatel.TableEnum.DOKLADY
         '
         'UltraTabPageControl8
         '
@@ -1341,7 +1341,7 @@ Partial Class Doklad_PohledavkaMimoIS
         Me.CtlPrijemce2.Name = "CtlPrijemce2"
         Me.CtlPrijemce2.Size = New System.Drawing.Size(449, 169)
         Me.CtlPrijemce2.TabIndex = 199
-        Me.CtlPrijemce2.Table = Ixleza.Ciselniky.Partners.ctlPrijemce.TableEnum.DOKLADY
+        Me.CtlPrijemce2.Table = IxleZa.Vydej.ctlPrijemce.TableEnum.DOKLADY
         '
         'TextBox3
         '

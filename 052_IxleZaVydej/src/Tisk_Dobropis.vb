@@ -303,7 +303,7 @@ Public Class Tisk_Dobropis
         End If
 
 
-        Dim Setting As Core.Setting.Structures.PrintDocumentSetting
+        Dim Setting As Core.Shared.Setting.Structures.PrintDocumentSetting
         If ChkStitek.Checked = True Then
             Setting = SettingForPrint.DocumentSetting(CboDocAdresniStitek.SelectedItem.DataValue)
 
@@ -448,7 +448,7 @@ Public Class Tisk_Dobropis
     ''' </summary>
     Private Sub CboDokument_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboDokument.ValueChanged
         Try
-            Dim DocSetting As Core.Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
+            Dim DocSetting As Core.Shared.Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
             nm_Kopie.Value = DocSetting.Copies
             Set_Printer(DocSetting.Printer)
 
@@ -504,7 +504,7 @@ Public Class Tisk_Dobropis
     ''' </summary>
     Private Sub cboDokumentProUcetnictvi_ValueChanged(sender As Object, e As EventArgs) Handles cboDokumentProUcetnictvi.ValueChanged
         Try
-            Dim DocSetting As Core.Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(cboDokumentProUcetnictvi.SelectedItem.DataValue)
+            Dim DocSetting As Core.Shared.Setting.Structures.PrintDocumentSetting = SettingForPrint.DocumentSetting(cboDokumentProUcetnictvi.SelectedItem.DataValue)
 
             nm_KopieProUcetnictvi.Value = DocSetting.Copies
 

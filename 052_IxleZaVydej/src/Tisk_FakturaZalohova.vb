@@ -35,7 +35,7 @@ Public Class Tisk_FakturaZalohova
 
     Private Sub Nacist()
         Dim True1 As Boolean = True
-        Dim Paremail As Partneri.Email.EmailingSettings
+        Dim Paremail As NETCore.Partneri.Email.EmailingSettings
         Dim iIDOdberatel As Integer = Doklady.Vydane.Doklad.IDOdberatel(iIDDoklad)
         Dim iIDPrijemce As Integer = Doklady.Vydane.Doklad.IDPrijemce(iIDDoklad)
         Dim bJeZahranicni As Boolean = Doklady.Vydane.Doklad.JeZahranicni(iIDDoklad)
@@ -67,7 +67,7 @@ Public Class Tisk_FakturaZalohova
         Printing.UI.GetList_Quality(cboKvalitaProUcetnictvi, Printing.Enums.Quality.NIKDY)
         Printing.UI.GetList_PaperSource(CboZdrojPapiruProUcetnictvi, Enums.PrintPaperSource.NEZADANO)
 
-        Paremail = Partneri.Email.GetPartnerEmailingSettings(iIDPrijemce)
+        Paremail = NETCore.Partneri.Email.GetPartnerEmailingSettings(iIDPrijemce)
 
         ' When the recipient partner has any attachment type enabled, that partner's addresses and
         ' attachment flags are used. The box is ticked only if the address list is not blank.
@@ -85,13 +85,13 @@ Public Class Tisk_FakturaZalohova
         Else
             If iIDOdberatel > 0 Then
                 txtEmailAdress.Text = ""
-                Dim pairs As SortedList(Of String, Partneri.PartnerContactInfo) = Partneri.Email.GetPartnerOthersEmails(iIDOdberatel)
-                For Each pair As Partneri.PartnerContactInfo In pairs.Values
+                Dim pairs As SortedList(Of String, NETCore.Partneri.PartnerContactInfo) = NETCore.Partneri.Email.GetPartnerOthersEmails(iIDOdberatel)
+                For Each pair As NETCore.Partneri.PartnerContactInfo In pairs.Values
                     txtEmailAdress.Text &= pair.Content & ";"
                 Next
 
-                pairs = Partneri.Email.GetPartnerEshopEmails(iIDOdberatel)
-                For Each pair As Partneri.PartnerContactInfo In pairs.Values
+                pairs = NETCore.Partneri.Email.GetPartnerEshopEmails(iIDOdberatel)
+                For Each pair As NETCore.Partneri.PartnerContactInfo In pairs.Values
                     txtEmailAdress.Text &= pair.Content & ";"
                 Next
             End If
@@ -176,22 +176,22 @@ Public Class Tisk_FakturaZalohova
                 ' name that was never created fails the Exists check, and delete errors are
                 ' swallowed.
                 Try
-                    If IO.File.Exists(FNamePDF) Then
-                        IO.File.Delete(FNamePDF)
+                    If System.IO.File.Exists(FNamePDF) Then
+                        System.IO.File.Delete(FNamePDF)
                     End If
                 Catch ex As Exception
                 End Try
 
                 Try
-                    If IO.File.Exists(FNameEDI) Then
-                        IO.File.Delete(FNameEDI)
+                    If System.IO.File.Exists(FNameEDI) Then
+                        System.IO.File.Delete(FNameEDI)
                     End If
                 Catch ex As Exception
                 End Try
 
                 Try
-                    If IO.File.Exists(FNameItems) Then
-                        IO.File.Delete(FNameItems)
+                    If System.IO.File.Exists(FNameItems) Then
+                        System.IO.File.Delete(FNameItems)
                     End If
                 Catch ex As Exception
                 End Try
@@ -221,7 +221,7 @@ Public Class Tisk_FakturaZalohova
     ''' </summary>
     Private Sub CboDokument_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CboDokument.ValueChanged
         Try
-            Dim tmp As Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(CInt(CboDokument.SelectedItem.DataValue))
+            Dim tmp As Core.Shared.Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(CInt(CboDokument.SelectedItem.DataValue))
             nm_Kopie.Value = tmp.Copies
             Set_Printer(tmp.Printer)
             ' The quality is stored as text and converted with Val. Non-numeric text becomes 0
@@ -319,7 +319,7 @@ Public Class Tisk_FakturaZalohova
 
     Private Sub cboDokumentProUcetnictvi_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboDokumentProUcetnictvi.ValueChanged
         Try
-            Dim tmp As Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(CInt(cboDokumentProUcetnictvi.SelectedItem.DataValue))
+            Dim tmp As Core.Shared.Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(CInt(cboDokumentProUcetnictvi.SelectedItem.DataValue))
             nm_KopieProUcetnictvi.Value = tmp.Copies
             Set_PrinterProUcetnictvi(tmp.Printer)
             Set_QualityProUcetnictvi(CType(CInt(Val(tmp.Quality)), Printing.Enums.Quality))

@@ -1,3 +1,6 @@
+Imports Core
+Imports Core.NETCore
+Imports Core.NETCore.Doklady.Vydane.Enums
 Imports Core.NETCore.Documents
 Imports Core.NETCore.Doklady
 Imports Core.NETCore.Documents.ReportFile
@@ -21,7 +24,7 @@ Partial Public Class Tisk_Paragon
 
             ' The printer list below reads the selected item of this combo, so this list has to be
             ' loaded first.
-            Printing.UI.GetList_AvailableDocs(PrintReportGroup.Doklady_Prodej_Doklad, CboDocDodaciList)
+            Core.Printing.UI.GetList_AvailableDocs(PrintReportGroup.Doklady_Prodej_Doklad, CboDocDodaciList)
 
             ' Processes pending window messages so the form can repaint between list loads. Any
             ' queued user input is also handled here, so event handlers may run before Nacist
@@ -31,10 +34,10 @@ Partial Public Class Tisk_Paragon
             Try
                 ' If no report is selected or the saved setting for it cannot be read, this throws
                 ' and the catch fills the printer list without a preset printer.
-                Printing.UI.GetList_Printers(cboTiskarnaDodaciListy, Setting.SettingForPrint.DocumentSetting(CInt(CboDocDodaciList.SelectedItem.DataValue)).Printer)
+                Core.Printing.UI.GetList_Printers(cboTiskarnaDodaciListy, Setting.SettingForPrint.DocumentSetting(CInt(CboDocDodaciList.SelectedItem.DataValue)).Printer)
                 Application.DoEvents()
             Catch ex As Exception
-                Printing.UI.GetList_Printers(cboTiskarnaDodaciListy)
+                Core.Printing.UI.GetList_Printers(cboTiskarnaDodaciListy)
                 Application.DoEvents()
             End Try
 
@@ -59,8 +62,8 @@ Partial Public Class Tisk_Paragon
                 GetDocumentDetails()
                 ' Unlike the plain call on the next line, this one also passes the partner's
                 ' default Paragon report.
-                Printing.UI.GetList_AvailableDocs2(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.Vydej_Paragon), Partner.DefaultPrintReportForGroup(i_ID_Prijemce, Partner.DefaultReportGroup.Paragon))
-                Printing.UI.GetList_AvailableDocs(PrintGroup, cboDokumentProUcetnictvi, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejProUcet_Paragon))
+                Core.Printing.UI.GetList_AvailableDocs2(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.Vydej_Paragon), Partner.DefaultPrintReportForGroup(i_ID_Prijemce, Partner.DefaultReportGroup.Paragon))
+                Core.Printing.UI.GetList_AvailableDocs(PrintGroup, cboDokumentProUcetnictvi, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejProUcet_Paragon))
 
 
                 Dim udcastka As UniversalController.CastkaDokladu
@@ -84,7 +87,7 @@ Partial Public Class Tisk_Paragon
                     Me.optUhradaRozvoz.Enabled = True
                     ' This runs after the preselection and clears it, so users with this setting
                     ' must pick a payment option themselves.
-                    If Settings.User.UserInterface.AllwaysChosePayment(CurrentConnection.mdCurrent.User.ID) Then
+                    If Core.Settings.User.UserInterface.AllwaysChosePayment(CurrentConnection.mdCurrent.User.ID) Then
                         Me.optUhradaPokladna.Checked = False
                         Me.optUhradaRozvoz.Checked = False
                         Me.OptKarta.Checked = False
@@ -115,21 +118,21 @@ Partial Public Class Tisk_Paragon
                     ' The printer default follows the report selected in CboDokument, so this must
                     ' run after that list is loaded. If nothing is selected, the catch loads
                     ' printers without a preset.
-                    Printing.UI.GetList_Printers(CboTiskarna, Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue).Printer)
+                    Core.Printing.UI.GetList_Printers(CboTiskarna, Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue).Printer)
 
                 Catch ex As Exception
 
-                    Printing.UI.GetList_Printers(CboTiskarna)
+                    Core.Printing.UI.GetList_Printers(CboTiskarna)
 
                 End Try
 
                 Try
 
-                    Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi, Setting.SettingForPrint.DocumentSetting(Me.cboDokumentProUcetnictvi.SelectedItem.DataValue).Printer)
+                    Core.Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi, Setting.SettingForPrint.DocumentSetting(Me.cboDokumentProUcetnictvi.SelectedItem.DataValue).Printer)
 
                 Catch ex As Exception
 
-                    Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi)
+                    Core.Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi)
 
                 End Try
 
@@ -262,8 +265,8 @@ Partial Public Class Tisk_Paragon
 
                         ' The report lists are still loaded while their combos are disabled,
                         ' because the printer lookups below read their selected items.
-                        Printing.UI.GetList_AvailableDocs(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.Vydej_Paragon))
-                        Printing.UI.GetList_AvailableDocs(PrintGroup, cboDokumentProUcetnictvi, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejProUcet_Paragon))
+                        Core.Printing.UI.GetList_AvailableDocs(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.Vydej_Paragon))
+                        Core.Printing.UI.GetList_AvailableDocs(PrintGroup, cboDokumentProUcetnictvi, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejProUcet_Paragon))
 
                         ' For PNS the driver list is filled again with the current user
                         ' preselected, replacing the route driver chosen at the start. The other
@@ -271,15 +274,15 @@ Partial Public Class Tisk_Paragon
                         Users.UI.FillListOfUsers(Me.cboRidic, Core.CurrentConnection.mdCurrent.User.ID, Users.Enums.UserTypes.Ridic)
 
                         Try
-                            Printing.UI.GetList_Printers(CboTiskarna, Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue).Printer)
+                            Core.Printing.UI.GetList_Printers(CboTiskarna, Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue).Printer)
                         Catch ex As Exception
-                            Printing.UI.GetList_Printers(CboTiskarna)
+                            Core.Printing.UI.GetList_Printers(CboTiskarna)
                         End Try
 
                         Try
-                            Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi, Setting.SettingForPrint.DocumentSetting(Me.cboDokumentProUcetnictvi.SelectedItem.DataValue).Printer)
+                            Core.Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi, Setting.SettingForPrint.DocumentSetting(Me.cboDokumentProUcetnictvi.SelectedItem.DataValue).Printer)
                         Catch ex As Exception
-                            Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi)
+                            Core.Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi)
                         End Try
 
                     Case Hardware.FiscalRegister.FiskalType.DatecsOLD
@@ -332,19 +335,19 @@ Partial Public Class Tisk_Paragon
                         Me.nm_Kopie.Enabled = False
                         Me.chkDontPrintDokument.Enabled = False
 
-                        Printing.UI.GetList_AvailableDocs(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.Vydej_Paragon))
-                        Printing.UI.GetList_AvailableDocs(PrintGroup, cboDokumentProUcetnictvi, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejProUcet_Paragon))
+                        Core.Printing.UI.GetList_AvailableDocs(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.Vydej_Paragon))
+                        Core.Printing.UI.GetList_AvailableDocs(PrintGroup, cboDokumentProUcetnictvi, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejProUcet_Paragon))
 
                         Try
-                            Printing.UI.GetList_Printers(CboTiskarna, Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue).Printer)
+                            Core.Printing.UI.GetList_Printers(CboTiskarna, Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue).Printer)
                         Catch ex As Exception
-                            Printing.UI.GetList_Printers(CboTiskarna)
+                            Core.Printing.UI.GetList_Printers(CboTiskarna)
                         End Try
 
                         Try
-                            Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi, Setting.SettingForPrint.DocumentSetting(Me.cboDokumentProUcetnictvi.SelectedItem.DataValue).Printer)
+                            Core.Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi, Setting.SettingForPrint.DocumentSetting(Me.cboDokumentProUcetnictvi.SelectedItem.DataValue).Printer)
                         Catch ex As Exception
-                            Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi)
+                            Core.Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi)
                         End Try
 
                     Case Hardware.FiscalRegister.FiskalType.Datecs
@@ -395,19 +398,19 @@ Partial Public Class Tisk_Paragon
                         Me.chkDontPrintDokument.Enabled = False
 
 
-                        Printing.UI.GetList_AvailableDocs(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.Vydej_Paragon))
-                        Printing.UI.GetList_AvailableDocs(PrintGroup, cboDokumentProUcetnictvi, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejProUcet_Paragon))
+                        Core.Printing.UI.GetList_AvailableDocs(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.Vydej_Paragon))
+                        Core.Printing.UI.GetList_AvailableDocs(PrintGroup, cboDokumentProUcetnictvi, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejProUcet_Paragon))
 
                         Try
-                            Printing.UI.GetList_Printers(CboTiskarna, Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue).Printer)
+                            Core.Printing.UI.GetList_Printers(CboTiskarna, Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue).Printer)
                         Catch ex As Exception
-                            Printing.UI.GetList_Printers(CboTiskarna)
+                            Core.Printing.UI.GetList_Printers(CboTiskarna)
                         End Try
 
                         Try
-                            Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi, Setting.SettingForPrint.DocumentSetting(Me.cboDokumentProUcetnictvi.SelectedItem.DataValue).Printer)
+                            Core.Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi, Setting.SettingForPrint.DocumentSetting(Me.cboDokumentProUcetnictvi.SelectedItem.DataValue).Printer)
                         Catch ex As Exception
-                            Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi)
+                            Core.Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi)
                         End Try
 
                     Case Hardware.FiscalRegister.FiskalType.Elcom
@@ -457,19 +460,19 @@ Partial Public Class Tisk_Paragon
                         Me.nm_Kopie.Enabled = False
                         Me.chkDontPrintDokument.Enabled = False
 
-                        Printing.UI.GetList_AvailableDocs(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.Vydej_Paragon))
-                        Printing.UI.GetList_AvailableDocs(PrintGroup, cboDokumentProUcetnictvi, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejProUcet_Paragon))
+                        Core.Printing.UI.GetList_AvailableDocs(PrintGroup, CboDokument, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.Vydej_Paragon))
+                        Core.Printing.UI.GetList_AvailableDocs(PrintGroup, cboDokumentProUcetnictvi, Documents.Settings.Printing.IDBaseReport(VychoziTiskopisy.VydejProUcet_Paragon))
 
                         Try
-                            Printing.UI.GetList_Printers(CboTiskarna, Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue).Printer)
+                            Core.Printing.UI.GetList_Printers(CboTiskarna, Setting.SettingForPrint.DocumentSetting(Me.CboDokument.SelectedItem.DataValue).Printer)
                         Catch ex As Exception
-                            Printing.UI.GetList_Printers(CboTiskarna)
+                            Core.Printing.UI.GetList_Printers(CboTiskarna)
                         End Try
 
                         Try
-                            Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi, Setting.SettingForPrint.DocumentSetting(Me.cboDokumentProUcetnictvi.SelectedItem.DataValue).Printer)
+                            Core.Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi, Setting.SettingForPrint.DocumentSetting(Me.cboDokumentProUcetnictvi.SelectedItem.DataValue).Printer)
                         Catch ex As Exception
-                            Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi)
+                            Core.Printing.UI.GetList_Printers(cboTiskarnaProUcetnictvi)
                         End Try
                 End Select
 

@@ -51,7 +51,7 @@ Partial Public Class Tisk_Paragon
             i_ID_Prijemce = Val(rdr.Item("ID_Prijemce") & "")
 
             i_DokladCastka = cSysnum(rdr.Item("Castka") & "")
-            i_DokladOdberatel = Partner.Nazev(Val(rdr.Item("ID_Prijemce") & ""))
+            i_DokladOdberatel = Core.NETCore.Partneri.Partner.Nazev(Val(rdr.Item("ID_Prijemce") & ""))
             i_DokladCislo = Trim(rdr.Item("Cislo_Dokladu") & "")
             ' Only a stored value of 1 counts as already written in the fiscal register; 0, NULL
             ' or any other value leaves it False.

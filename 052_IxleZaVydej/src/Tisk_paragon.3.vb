@@ -1,6 +1,6 @@
 Imports Core
 Imports Core.Setting
-Imports Core.Setting.Structures
+Imports Core.Shared.Setting.Structures
 
 Imports Infragistics.Win.UltraWinEditors
 Imports Ixleza.Controls
@@ -308,10 +308,10 @@ Partial Public Class Tisk_Paragon
                 If PrintEmailAttachment1.SendPDF = True Then
 
 
-                    PdfName = Printing.Print.CreatePDF(CboDokument.SelectedItem.DataValue, Val(iIDDoklad), _qryType:=Core.Printing.Enums.QryType.DataSet, i_DokladOdberatel:=Me.i_DokladOdberatel)
+                    PdfName = Printing.Print.CreatePDF(CboDokument.SelectedItem.DataValue, Val(iIDDoklad), Type:=Core.Printing.Enums.QryType.DataSet, DocName:=Me.i_DokladOdberatel)
                 End If
                 If PrintEmailAttachment1.SendEDI = True Then
-                    EdiDocName = IxleZa.EDI.Export.IxlezaNET.VydaneDoklady.ExportToIxlezaXML(iIDDoklad, IncludingAttachment:=True)
+                    EdiDocName = IxleZa.EDI.Export.IxlezaNET.VydaneDoklady.ExportToIxlezaXML(iIDDoklad, True)
                 End If
                 If PrintEmailAttachment1.SendApsi Then
                     EdiDocName = IxleZa.EDI.Export.IxlezaNET.VydaneDoklady.ExportToApsi(iIDDoklad)
@@ -320,7 +320,7 @@ Partial Public Class Tisk_Paragon
                     ItemsDoc = Core.Printing.Print.CreateExportItems(iIDDoklad, Printing.Print.ExportItemsType.vydane, PrintEmailAttachment1.SendItemsFormat, True, "")
                 End If
 
-                Odpoved = Core.NETCore.Communication.Email.MailServices.sendmail(Settings.System.Email.SMTPSetting, txtEmailAdress.Text, Core.Setting.SettingForPrint.Subject(PrintGroup), Core.Setting.SettingForPrint.EmailBody(PrintGroup), PdfName & ";" & EdiDocName & ";" & ItemsDoc)
+                Odpoved = Core.NETCore.Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting, txtEmailAdress.Text, Core.Setting.SettingForPrint.Subject(PrintGroup), Core.Setting.SettingForPrint.EmailBody(PrintGroup), PdfName & ";" & EdiDocName & ";" & ItemsDoc)
                 ' The send result is stored either way, so a failed send marks the document as not
                 ' sent.
                 NETCore.Doklady.Vydane.Doklad.SentByEmail(iIDDoklad) = Odpoved
@@ -378,7 +378,7 @@ Partial Public Class Tisk_Paragon
             End If
             ' The cash dialog gets the amount in the foreign currency with that currency's
             ' abbreviation. It is shown only when the current user's setting asks for it.
-            If Settings.User.UserInterface.CashDialog(Core.CurrentConnection.mdCurrent.User.ID) Then
+            If Core.Settings.User.UserInterface.CashDialog(Core.CurrentConnection.mdCurrent.User.ID) Then
 
                 Dim frmPokladnaOdecetHotovostiInstance As New frmPokladnaOdecetHotovosti(cZaokrouhleniCastky.Castka_Cizi, Core.NETCore.WorldRegions.Currency.Currency(cZaokrouhleniCastky.IDMenaCizi).Zkratka)
                 frmPokladnaOdecetHotovostiInstance.ShowDialog()

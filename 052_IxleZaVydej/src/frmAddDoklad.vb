@@ -7,7 +7,7 @@ Imports Ixleza.Controls
 Public Class frmAddDoklad
     Private iIDPartner As Integer = -1
     Private iIDDruhDokladu As Enums.Druhy
-    Sub New(ByVal IDPartner As Integer, ByVal DruhDokladu As Enums.Druhy)
+    Sub New(ByVal IDPartner As Integer, Optional ByVal DruhDokladu As Enums.Druhy = Enums.Druhy.Nedefinovan)
 
         ' This call is required by the Windows Form Designer.
         InitializeComponent()

@@ -47,7 +47,7 @@ Partial Public Class frmPrehledProdeje
                     vbLf & "              DOKLADY_Polozky.Cena_Celkem_PoSleve,  " & _
                     vbLf & "              DOKLADY_Polozky.Cena_MJ_PoSleve_Cizi,  " & _
                     vbLf & "              DOKLADY_Polozky.Cena_Celkem_PoSleve_Cizi,  " & _
-                    vbLf & "              CASE WHEN isnull(DOKLADY_Polozky.ID_Doklad,-1) = -3  THEN '" & TranslateObject("Storno výdeje") & "' ELSE isnull(DOKLADY_CIS_Druhy.Zkratka,'') + '-' + isnull(DOKLADY.Cislo_Dokladu,'') END as CisloDokladu,  " & _
+                    vbLf & "              CASE WHEN isnull(DOKLADY_Polozky.ID_Doklad,-1) = -3  THEN '" & TSaver.TranslateObject("Storno výdeje") & "' ELSE isnull(DOKLADY_CIS_Druhy.Zkratka,'') + '-' + isnull(DOKLADY.Cislo_Dokladu,'') END as CisloDokladu,  " & _
                     vbLf & "              Vydejky.Cislo as CisloVydejky, " & _
                     vbLf & "              OBJEDNAVKY.Cislo_Objednavky as CisloObjednavky, " & _
                     vbLf & "              VRACENKY.Cislo as CisloVratky, " & _

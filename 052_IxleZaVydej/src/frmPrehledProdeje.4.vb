@@ -25,7 +25,7 @@ Partial Public Class frmPrehledProdeje
         ' is reset to Cancel, so IDSelectedItem keeps its old value.
         If Me.DialogResult = DialogResult.OK Then
             If Grd.SelectedID("IDPolozka") = -1 Then
-                UI.MsgboxTranslated("Není vybrána žádná položka.", MsgBoxStyle.Information)
+                Ixleza.Controls.UI.MsgboxTranslated("Není vybrána žádná položka.", MsgBoxStyle.Information)
                 e.Cancel = True
                 Me.DialogResult = DialogResult.Cancel
             Else
@@ -116,7 +116,7 @@ Partial Public Class frmPrehledProdeje
             ' an empty or null cell into 0, so such a row goes on to the period lock check.
             If Val(Grd.Selected.Rows(DeleteItem).Cells("IDDoklad").Value & "") > 0 Then
                 CountCantDelete += 1
-            ElseIf Vydejka.IsPeriodLocked(CInt(Val(Grd.Selected.Rows(DeleteItem).Cells("IDDoklad").Value & ""))) Then
+            ElseIf NETCore.Warehouse.Vydejka.IsPeriodLocked(CInt(Val(Grd.Selected.Rows(DeleteItem).Cells("IDDoklad").Value & ""))) Then
                 CountCantDelete += 1
             Else
                 CountCanDelete += 1
@@ -126,7 +126,7 @@ Partial Public Class frmPrehledProdeje
         ' Mixed selection asks the user before going on. All deletable returns True without
         ' asking. None deletable, or nothing selected, shows a message and returns False.
         If CountCantDelete > 0 And CountCanDelete > 0 Then
-            If (UI.MsgboxTranslated("Některé položky mají vazbu na doklad nebo se nacházejí v uzamčeném období a nelze je zde odstranit (celkem:" & CountCantDelete & " z " & CountCanDelete & "). Tyto položky nebudou odstraněny. Přejete si pokračovat?", MsgBoxStyle.YesNo)) = MsgBoxResult.Yes Then
+            If (Ixleza.Controls.UI.MsgboxTranslated("Některé položky mají vazbu na doklad nebo se nacházejí v uzamčeném období a nelze je zde odstranit (celkem:" & CountCantDelete & " z " & CountCanDelete & "). Tyto položky nebudou odstraněny. Přejete si pokračovat?", MsgBoxStyle.YesNo)) = MsgBoxResult.Yes Then
                 Return True
             Else
                 Return False
@@ -134,10 +134,10 @@ Partial Public Class frmPrehledProdeje
         ElseIf CountCantDelete = 0 And CountCanDelete > 0 Then
             Return True
         ElseIf CountCantDelete > 0 And CountCanDelete = 0 Then
-            UI.MsgboxTranslated("Označené položky mají vazbu na doklad nebo se nacházejí v uzamčeném období a nelze je zde odstranit.", MsgBoxStyle.Information)
+            Ixleza.Controls.UI.MsgboxTranslated("Označené položky mají vazbu na doklad nebo se nacházejí v uzamčeném období a nelze je zde odstranit.", MsgBoxStyle.Information)
             Return False
         Else
-            UI.MsgboxTranslated("Nejsou vybrány žádné položky k odstranění.", MsgBoxStyle.Information)
+            Ixleza.Controls.UI.MsgboxTranslated("Nejsou vybrány žádné položky k odstranění.", MsgBoxStyle.Information)
             Return False
         End If
     End Function
@@ -153,12 +153,12 @@ Partial Public Class frmPrehledProdeje
 
             If Not ValidateDelete() Then Exit Sub
             ' The grid is reloaded only when the deletion call reports success.
-            If Vydejka.DeleteItemsByIDsWithOrderDialog(Grd.SelectedIDs("IDPolozka")) Then
+            If NETCore.Warehouse.Vydejka.DeleteItemsByIDsWithOrderDialog(Grd.SelectedIDs("IDPolozka")) Then
                 Nacist()
             End If
         Catch
             ' Any exception is shown as localized string 891 followed by the error description.
-            UI.MsgboxTranslated(Translator.LocalizedString(891) & Err.Description, MsgBoxStyle.Exclamation)
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(891) & Err.Description, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -206,12 +206,12 @@ Partial Public Class frmPrehledProdeje
             Dim QtyMax As Double = ExpRow.Cells("Mnozstvi_Vydej").Value - cSysnum(ExpRow.Cells("MnozstviVracene").Value & "")
             'Prohibit adding zero(or lower) quantity item into Custom action screen
             If ExpRow.Cells("Mnozstvi_Vydej").Value <= 0 Then
-                UI.MsgboxTranslated("Záporné položky nelze přidat do výběru.", MsgBoxStyle.Information)
+                Ixleza.Controls.UI.MsgboxTranslated("Záporné položky nelze přidat do výběru.", MsgBoxStyle.Information)
             ElseIf QtyMax <= 0 Then
-                UI.MsgboxTranslated("Položku nelze vrátit (již byla vrácena).", MsgBoxStyle.Information)
+                Ixleza.Controls.UI.MsgboxTranslated("Položku nelze vrátit (již byla vrácena).", MsgBoxStyle.Information)
             Else
                 ' Only PL adds rules here; CZ and SK rows go straight to the duplicate check.
-                Select Case Core.Config.Global.Localization.CountryOptions.O().DocumentsCountryModel
+                Select Case Core.NETCore.Localization.CountryOptions.O().DocumentsCountryModel
                     Case CountryModel.Cz
                     Case CountryModel.Sk
                     Case CountryModel.Pl
@@ -220,24 +220,24 @@ Partial Public Class frmPrehledProdeje
                         ' match. The ContainItems guard lets the first row through on an empty
                         ' list.
                         If ContainItemsWithDocument() And Val(ExpRow.Cells("IDDoklad").Value & "") < 1 And ContainItems() Then
-                            UI.MsgboxTranslated("V režimu PL nelze vytvářet dobropisy pokud není původní položka již vyúčtovaná.", MsgBoxStyle.Information)
+                            Ixleza.Controls.UI.MsgboxTranslated("V režimu PL nelze vytvářet dobropisy pokud není původní položka již vyúčtovaná.", MsgBoxStyle.Information)
                             ' Exit For stops at this row, but rows added earlier in the loop stay
                             ' in the list and the refresh below still runs.
                             Exit For
                         End If
 
                         If Not ContainItemsWithDocument() And Val(ExpRow.Cells("IDDoklad").Value & "") > 0 And ContainItems() Then
-                            UI.MsgboxTranslated("V režimu PL nelze vytvářet dobropisy pokud není původní položka již vyúčtovaná.", MsgBoxStyle.Information)
+                            Ixleza.Controls.UI.MsgboxTranslated("V režimu PL nelze vytvářet dobropisy pokud není původní položka již vyúčtovaná.", MsgBoxStyle.Information)
                             Exit For
                         End If
 
                         If ContainItemsWithoutDocument() And Val(ExpRow.Cells("IDDoklad").Value & "") > 0 And ContainItems() Then
-                            UI.MsgboxTranslated("V režimu PL nelze kombinovat vyúčtované a nevyúčtované položky.", MsgBoxStyle.Information)
+                            Ixleza.Controls.UI.MsgboxTranslated("V režimu PL nelze kombinovat vyúčtované a nevyúčtované položky.", MsgBoxStyle.Information)
                             Exit For
                         End If
 
                         If Not ContainItemsWithoutDocument() And Val(ExpRow.Cells("IDDoklad").Value & "") < 1 And ContainItems() Then
-                            UI.MsgboxTranslated("V režimu PL nelze kombinovat vyúčtované a nevyúčtované položky.", MsgBoxStyle.Information)
+                            Ixleza.Controls.UI.MsgboxTranslated("V režimu PL nelze kombinovat vyúčtované a nevyúčtované položky.", MsgBoxStyle.Information)
                             Exit For
                         End If
 
@@ -246,7 +246,7 @@ Partial Public Class frmPrehledProdeje
                         ' currency, rows from several documents may be mixed.
                         If ContainItemsWithDocument() And Val(ExpRow.Cells("IDDoklad").Value & "") > 0 And Not Val(ExpRow.Cells("IDDoklad").Value & "") = FirstDocumentID() Then
                             If Doklad.IDMena(FirstDocumentID()) <> Doklad.IDMenaCizi(FirstDocumentID()) Then
-                                UI.MsgboxTranslated("V režimu PL nelze vystavovat dobropisy z více dokladů (platí pouze pro cizí měny). S ohledem na kurz měny musí být vystaven dobropis vždy pouze z jediného dokladu.", MsgBoxStyle.OkOnly)
+                                Ixleza.Controls.UI.MsgboxTranslated("V režimu PL nelze vystavovat dobropisy z více dokladů (platí pouze pro cizí měny). S ohledem na kurz měny musí být vystaven dobropis vždy pouze z jediného dokladu.", MsgBoxStyle.OkOnly)
                                 Exit For
                             End If
                         End If
@@ -333,7 +333,7 @@ Partial Public Class frmPrehledProdeje
         ' visibility as it was.
         If CurTab = "GoodsBack" Then
 
-            Select Case Core.Config.Global.Localization.CountryOptions.O().DocumentsCountryModel
+            Select Case Core.NETCore.Localization.CountryOptions.O().DocumentsCountryModel
                 Case CountryModel.Cz, CountryModel.Sk
                     Me.IToolbar1.Tools("CreateReturnDoc").SharedProps.Visible = True
                     Me.IToolbar1.Tools("CreateDelivery").SharedProps.Visible = True
@@ -386,7 +386,7 @@ Partial Public Class frmPrehledProdeje
         For Each row As Infragistics.Win.UltraWinGrid.UltraGridRow In grdItemsToMake.Rows
             ' One row with zero or negative Qty rejects the whole list.
             If row.Cells("Qty").Value <= 0 Then
-                UI.MsgboxTranslated("Množství musí být větší než 0.", MsgBoxStyle.Information)
+                Ixleza.Controls.UI.MsgboxTranslated("Množství musí být větší než 0.", MsgBoxStyle.Information)
                 Return False
             End If
         Next
@@ -401,7 +401,7 @@ Partial Public Class frmPrehledProdeje
             End If
         Next
         If KvantitaCelkem = 0 Then
-            UI.MsgboxTranslated("Pro žádnou z označených položek nelze vystavit zpětný list.", MsgBoxStyle.Information)
+            Ixleza.Controls.UI.MsgboxTranslated("Pro žádnou z označených položek nelze vystavit zpětný list.", MsgBoxStyle.Information)
             Return False
         End If
 

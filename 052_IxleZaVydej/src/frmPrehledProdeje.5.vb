@@ -331,7 +331,7 @@ Partial Public Class frmPrehledProdeje
                 .CellAppearance.FontData.Bold = DefaultableBoolean.True
 
                 .EditorComponent = Me.UltraNumericEditor1
-                .ButtonDisplayStyle = ButtonDisplayStyle.OnMouseEnter
+                .ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.OnMouseEnter
                 .Width = ((Me.Width / 100) * 25)
                 .Width = 75
                 .CellAppearance.FontData.SizeInPoints = 12
@@ -356,7 +356,7 @@ Partial Public Class frmPrehledProdeje
                 .CellAppearance.TextHAlign = HAlign.Right
                 .CellAppearance.TextVAlign = VAlign.Middle
                 .EditorComponent = Me.nmCorrectionPrice
-                .ButtonDisplayStyle = ButtonDisplayStyle.OnMouseEnter
+                .ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.OnMouseEnter
                 .Width = 75
             End With
             With .Columns("CorrectionPercent")
@@ -369,7 +369,7 @@ Partial Public Class frmPrehledProdeje
                 .CellAppearance.BackColor = Color.White
                 .CellAppearance.TextHAlign = HAlign.Right
                 .EditorComponent = Me.nmCorrectionPrice
-                .ButtonDisplayStyle = ButtonDisplayStyle.OnMouseEnter
+                .ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.OnMouseEnter
                 .Width = 60
             End With
             With .Columns("AfterCorrection")
@@ -384,7 +384,7 @@ Partial Public Class frmPrehledProdeje
                 .CellAppearance.TextVAlign = VAlign.Middle
                 .CellAppearance.FontData.Bold = DefaultableBoolean.True
                 .EditorComponent = Me.nmAfterCorrection
-                .ButtonDisplayStyle = ButtonDisplayStyle.OnMouseEnter
+                .ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.OnMouseEnter
                 .Width = 75
             End With
             With .Columns("ForeignPriceCurrency")

@@ -251,7 +251,7 @@ Partial Public Class frmPrehledProdeje
             Next
 
             ' Only the PL model rejects mixing signs. CR and SK add no check here.
-            Select Case Config.[Global].Localization.CountryOptions.O.DocumentsCountryModel
+            Select Case NETCore.Localization.CountryOptions.O.DocumentsCountryModel
                 Case Global.Core.Config.[Global].Enums.CountryModel.CR
 
                 Case Global.Core.Config.[Global].Enums.CountryModel.SK
@@ -268,7 +268,7 @@ Partial Public Class frmPrehledProdeje
 
             ' Zero corrections are rejected in every country model, after the PL check.
             If bIsNull Then
-                MsgboxTranslated("V seznamu jsou položky s nulovou korekcí. Takové položky nelze přidat." & NewLine & "Odstraňte tyto položky nebo upravte korekci.", MsgBoxStyle.Information)
+                MsgboxTranslated("V seznamu jsou položky s nulovou korekcí. Takové položky nelze přidat." & ControlChars.NewLine & "Odstraňte tyto položky nebo upravte korekci.", MsgBoxStyle.Information)
                 Exit Sub
             End If
 

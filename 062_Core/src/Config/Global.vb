@@ -174,6 +174,12 @@ Public Class [Global]
                 Return Nastaveni(100008001) <> 0
             End Get
         End Property
+        ''' <summary>Paragon placeny kartou se pri tisku zapise jako uhrazeny (SET_ID 100045120; 052 Tisk_Paragon).</summary>
+        Public ReadOnly Property SavePaymentViaCard As Boolean
+            Get
+                Return Nastaveni(100045120) <> 0
+            End Get
+        End Property
     End Class
 
     Public Class Enums

@@ -147,6 +147,9 @@ Public Module Print
         Vydejky = 2
         ''' <summary>Polozky dokladu bez kontroly existence souboru (052 hromadny tisk, priloha e-mailu).</summary>
         NotCheckExist = qryItems
+        ''' <summary>Polozky vydaneho dokladu a dodaciho listu (tisk paragonu a dobropisu 052).</summary>
+        vydane = Doklad
+        Dodsaci_List = Vydejka
     End Enum
 
     ''' <summary>

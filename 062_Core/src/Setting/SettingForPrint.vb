@@ -12,7 +12,7 @@ Public Class SettingForPrint
     ''' </summary>
     Public Shared Function DocumentSetting(ByVal IDReport As Integer) As PrintDocumentSetting
         Dim Result As New PrintDocumentSetting
-        Dim cm As New SqlCommand("SELECT ID_Skupina, Nazev, Default_Printer, Copies, Quality, PaperSource FROM PRINT_Report with (nolock) WHERE ID=@ID", Global.Core.NETCore.Database.Connection)
+        Dim cm As New SqlCommand("SELECT ID_Skupina, Nazev, Default_Printer, Copies, Quality, PaperSource, PrintSimpleInvoiceAsInvoice FROM PRINT_Report with (nolock) WHERE ID=@ID", Global.Core.NETCore.Database.Connection)
         cm.Parameters.AddWithValue("@ID", IDReport)
         Dim rd As SqlDataReader = cm.ExecuteReader()
         Try
@@ -23,6 +23,7 @@ Public Class SettingForPrint
                 Result.Copies = CInt(Val(rd("Copies") & ""))
                 Result.Quality = Trim(rd("Quality") & "")
                 Result.PaperSource = Trim(rd("PaperSource") & "")
+                Result.PrintSimpleInvoiceAsInvoice = Val(rd("PrintSimpleInvoiceAsInvoice") & "") <> 0
             End If
         Finally
             Global.Core.NETCore.Database.Close(rd, cm)
@@ -95,6 +96,32 @@ Public Class SettingForPrint
     Public Shared ReadOnly Property DisableAccountPrint_Faktura As Boolean
         Get
             Return Val(GlobalniHodnota(100018012)) <> 0
+        End Get
+    End Property
+
+    ''' <summary>Paragon a dobropis se netisknou pro ucetni (SET_ID 100018120, 100018121; chybejici radek = ne).</summary>
+    Public Shared ReadOnly Property DisableAccountPrint_Paragon As Boolean
+        Get
+            Return Val(GlobalniHodnota(100018120)) <> 0
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property DisableAccountPrint_Dobropis As Boolean
+        Get
+            Return Val(GlobalniHodnota(100018121)) <> 0
+        End Get
+    End Property
+
+    ''' <summary>Paragon na fiskalni pokladne: s hlavickou zakaznika (SET_ID 100018122) a s dodacim listem (SET_ID 100018123); chybejici radek = ne.</summary>
+    Public Shared ReadOnly Property FiskalFillCustomerHeader As Boolean
+        Get
+            Return Val(GlobalniHodnota(100018122)) <> 0
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property FiskalPrintDodaciList As Boolean
+        Get
+            Return Val(GlobalniHodnota(100018123)) <> 0
         End Get
     End Property
 

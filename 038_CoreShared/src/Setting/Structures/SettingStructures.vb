@@ -85,5 +85,7 @@ Public Structure PrintDocumentSetting
   Public LastPagePrinter As String
   Public OtherPagePrinter As String
   Public UsePSDefaultPrinter As Boolean
+  ''' <summary>Zjednoduseny doklad (paragon) se tiskne jako faktura (PRINT_Report.PrintSimpleInvoiceAsInvoice).</summary>
+  Public PrintSimpleInvoiceAsInvoice As Boolean
 End Structure
 End Namespace

@@ -66,5 +66,10 @@ Public Class Ciselnik
         End Try
     End Function
 
+    ''' <summary>Ciselniky, jak je plni editor pohledavky mimo system (052): meny.</summary>
+    Public Enum CiselnikTabulka
+        Meny = Enums.CiselnicekList.TypyMeny
+    End Enum
+
 End Class
 End Namespace

@@ -29,6 +29,8 @@ Public Class UniversalController
         Ve_zpracovani = 3
         ''' <summary>Uhrazeno pri prodeji v pokladne (paragon uhrazeny pokladnim dokladem).</summary>
         UhrazenoVPokladne = 4
+        ''' <summary>Uhrazen zcela, nebo je uhrada zahajena (prikaz k uhrade); tisk dobropisu (052).</summary>
+        UhrazenZcelaTeduZahajen = 5
     End Enum
 
     ''' <summary>Zpracovani zavazku: ve zpracovani (je k nemu prikaz) nebo ne.</summary>
@@ -229,5 +231,28 @@ Public Class UniversalController
             NastavSloupec("StavObsahu", ID, value)
         End Set
     End Property
+    ''' <summary>Doklad je pohledavka nebo zavazek vedeny mimo system (DOKLADY.JePohledavkaZavazekMimoIS); 052 PCLDoklady ho otevira v Doklad_PohledavkaMimoIS.</summary>
+    Public Shared Property JePohledavkaZavazekMimoIS(ByVal ID As Integer) As Boolean
+        Get
+            Dim Cmd As New SqlCommand("SELECT isnull(JePohledavkaZavazekMimoIS,0) FROM DOKLADY WHERE ID=@ID", Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@ID", ID)
+                Return Val(Cmd.ExecuteScalar & "") <> 0
+            Finally
+                Database.Close(Cmd)
+            End Try
+        End Get
+        Set(ByVal value As Boolean)
+            Dim Cmd As New SqlCommand("UPDATE DOKLADY SET JePohledavkaZavazekMimoIS=@V WHERE ID=@ID", Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@V", If(value, 1, 0))
+                Cmd.Parameters.AddWithValue("@ID", ID)
+                Cmd.ExecuteNonQuery()
+            Finally
+                Database.Close(Cmd)
+            End Try
+        End Set
+    End Property
+
 End Class
 End Namespace

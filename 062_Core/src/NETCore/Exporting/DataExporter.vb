@@ -26,6 +26,10 @@ Public Class DataExporter
         XLS2007 = Excel2007
         CSV_SC = CSV_delimiter_semicolon
         CSV_T = CSV_delimiter_tab
+        ''' <summary>Dalsi formaty, jak je nabizi tisk paragonu a dobropisu (052).</summary>
+        HTML = 120
+        API_format_Sloupce = 121
+        ExportToXLSContais = Excel2007
     End Enum
 
     ''' <summary>

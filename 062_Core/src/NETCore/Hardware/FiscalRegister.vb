@@ -128,5 +128,14 @@ Public Class FiscalRegister
     End Sub
 #End Region
 
+    ''' <summary>Forma platby na pokladne FT4000 (FT4000Control.GetFormaPlatby); Nezjistitelna = bez nastaveni.</summary>
+    Public Enum FormaPlatby
+        Nezjistitelna = 0
+        Hotovost = 1
+        PlatebniKarta = 2
+        Stravenky = 3
+        Seky = 4
+    End Enum
+
 End Class
 End Namespace

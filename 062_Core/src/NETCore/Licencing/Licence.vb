@@ -93,8 +93,11 @@ Public Class Licence
     ''' <summary>Funkce klienta, ktere licence povoluje.</summary>
     Public Class ClientSideFeatures
         Public ReadOnly TecDoc As LicencedFeature
+        ''' <summary>Ucetnictvi majetku (prezauctovani dobropisu po zmene data, 052).</summary>
+        Public ReadOnly Ucetnictvi_Majetek As LicencedFeature
         Friend Sub New(ByVal Owner As Licence)
             TecDoc = New LicencedFeature(Owner, "TECDOC")
+            Ucetnictvi_Majetek = New LicencedFeature(Owner, "UCETNICTVI_MAJETEK")
         End Sub
     End Class
 

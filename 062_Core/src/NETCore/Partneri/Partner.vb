@@ -745,6 +745,9 @@ Public Class Partner
         Faktura = Faktury
         Vydejka = Vydejky
         Nabidky = 50
+        ''' <summary>Skupiny, jak je jmenuje tisk paragonu a dobropisu (052).</summary>
+        Paragon = Paragony
+        VydaneDoklady = Dobropisy
     End Enum
 
     Public Shared Property DefaultPrintReportForGroup(ByVal ID As Integer, ByVal Group As DefaultReportGroup) As Integer

@@ -28,5 +28,15 @@ Public Class ProgressManager
     Public Sub HideProgress()
         MainForm.GetNew.RaiseProgress()
     End Sub
+
+    ''' <summary>Prubeh o Steps krocich bez moznosti preruseni (052 frmPrehledProdeje); hodnota je cislo kroku.</summary>
+    Public Sub New(ByVal Title As String, ByVal Steps As Integer)
+        Me.New(Title, Steps, False, Steps)
+    End Sub
+
+    ''' <summary>Ukaze krok Stp s textem Text.</summary>
+    Public Sub ShowInfo(ByVal Text As String, ByVal Stp As Integer)
+        ShowInfo(Text, "", Stp, Stp)
+    End Sub
 End Class
 End Namespace

@@ -116,5 +116,10 @@ Public Class UI
         Return PriceAreas.UI.Vyber(Ixleza.Controls.TSaver.TranslateObject("Uživatelé"), "SELECT ID, Uzivatel FROM v_UZIVATELE_Seznam ORDER BY Uzivatel", -1)
     End Function
 
+    ''' <summary>Naplni combo osobami daneho druhu bez archivovanych a skrytych, bez prazdne polozky (tisk paragonu 052).</summary>
+    Public Shared Sub FillListOfUsers(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDVybrany As Integer, ByVal Typ As Enums.UserTypes)
+        FillListOfUsers(Cbo, IDVybrany, Typ, False, False, False)
+    End Sub
+
 End Class
 End Namespace

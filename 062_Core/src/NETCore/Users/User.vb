@@ -572,5 +572,13 @@ Public Class User
             Database.Close(cm)
         End Try
     End Function
+    ''' <summary>
+    ''' Role dovoluje v pohybech (vydejkach, prehled prodeje 052) jen odberatele, jejichz je uzivatel
+    ''' vlastnikem: volba sekce vydejek je omezena na vlastni.
+    ''' </summary>
+    Public Shared Function RoleMovementsByCustomer(ByVal IDUser As Integer) As Boolean
+        Return RoleOption(IDUser, RoleSectionFilter.SKL_Vydejky) = RoleSectionOption.Omezene_jen_vlastni
+    End Function
+
 End Class
 End Namespace

@@ -9,6 +9,18 @@ Public Class ZapisNaSklad
     Public Class WriteOnStockResponse
         Public IDVydejka As Integer = -1
         Public IDPrijemka As Integer = -1
+        ''' <summary>Jmena, jimiz vysledek cte prehled prodeje (052): minusova vydejka vracene veci na sklad, prijemka odkupu; dodaci list dodavateli zapis nevytvari.</summary>
+        Public IDDeliveryNote_SendToSupplier As Integer = -1
+        Public ReadOnly Property IDDeliveryNote_TakeOnStock As Integer
+            Get
+                Return IDVydejka
+            End Get
+        End Property
+        Public ReadOnly Property IDSupplierDeliveryNote As Integer
+            Get
+                Return IDPrijemka
+            End Get
+        End Property
     End Class
 
     Public Shared Function WriteOnStock(ByVal IDZpetnyList As Integer) As WriteOnStockResponse

@@ -38,5 +38,24 @@ Partial Public Class ZpetnyList
         End Try
     End Function
 
+
+    ''' <summary>Odberatel a prijemce zpetneho listu (VRACENKY.ID_Kontakt, ID_Prijemce); -1 bez nich (052 frmPrehledProdeje).</summary>
+    Public Shared Function IDPartner(ByVal ID As Integer) As Integer
+        Return Sloupec_h052g("ID_Kontakt", ID)
+    End Function
+
+    Public Shared Function IDPrijemce(ByVal ID As Integer) As Integer
+        Return Sloupec_h052g("ID_Prijemce", ID)
+    End Function
+
+    Private Shared Function Sloupec_h052g(ByVal Sloupec As String, ByVal ID As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT isnull(" & Sloupec & ",-1) FROM VRACENKY WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return CInt(Val(cm.ExecuteScalar & ""))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

@@ -67,5 +67,11 @@ Public Enum AttachDocType
     Typy_Sluzeb = 15
     ''' <summary>Prilohy prijateho dokladu (seznam prijatych dokladu 009), jako ostatni doklady.</summary>
     Doklady_Prijate = Dokument
+    ''' <summary>Prilohy vydaneho dokladu v editorech zalohove faktury, dobropisu, paragonu, faktury za body a pohledavky (052).</summary>
+    Doklad = Dokument
+    IssuedInvoice = Dokument
+    DOKLADY = Dokument
+    _Default = Dokument
+    _Neurceno = Undefined
 End Enum
 End Namespace

@@ -13,5 +13,7 @@ Public Enum TypVazbyDeniku
     Prijemka = 90
     ''' <summary>Vydejka (DOKLADY_Prijemky.ID), jejiz denik ukazuje editor vydejky (052).</summary>
     Vydejka = Prijemka
+    ''' <summary>Vydany doklad (DOKLADY.ID), jehoz denik ukazuje editor paragonu (052).</summary>
+    VydanyDoklad = FinancniCeny
 End Enum
 End Namespace

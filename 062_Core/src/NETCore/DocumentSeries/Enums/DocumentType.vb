@@ -42,5 +42,9 @@ Public Enum DocumentType
     ''' <summary>Vydejka / dodaci list (052 Vydejka): docasne cislo noveho a konecne pri ulozeni.</summary>
     VydejkaDodaciList = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Vydejka
     Type_3000_VydejkaSkladova = Core.[Shared].DocumentSeries.Enums.DocumentType.SD_Vydejka
+    ''' <summary>Paragon a pohledavka mimo system (052 Doklad_Paragon, Doklad_PohledavkaMimoIS), jak je vede 038.</summary>
+    Paragon = Core.[Shared].DocumentSeries.Enums.DocumentType.VD_Paragon
+    VydanyDoklad_PohledavkaMimoIS = Core.[Shared].DocumentSeries.Enums.DocumentType.Pohledavka
+    VydanyDoklad_PohledavkaMimoIS_Zahranicni = Core.[Shared].DocumentSeries.Enums.DocumentType.Pohledavka
 End Enum
 End Namespace

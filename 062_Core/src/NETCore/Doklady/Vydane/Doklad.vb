@@ -91,7 +91,7 @@ Public Class Doklad
     ''' relace; vraci jeho ID.
     ''' </summary>
     Public Shared Function Create(ByVal Options As CreateOptions) As Integer
-        Dim Session = CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Dim Session = If(Options.CSI, CurrentConnection.mdCurrent.GetCurrentSessionInfo)
         Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Stredisko, ID_Sklad, ID_Uzivatel, ID_OriginDocument, ID_Mena_Cizi, TypCeny, Castka_Celkem, Datum_Splatnost, Datum_ZdanPlneni, Kurz2, UCT_Mesic, UCT_Rok, ID_Doprava) " &
                                  "VALUES (@Typ, @Druh, GETDATE(), @Partner, @Prijemce, @Forma, @Stredisko, @Sklad, @Uzivatel, @Origin, (SELECT ID_Mena_Cizi FROM DOKLADY WHERE ID=@Origin), @TypCeny, 0, GETDATE(), GETDATE(), 1, MONTH(GETDATE()), YEAR(GETDATE()), -1) SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
@@ -105,7 +105,9 @@ Public Class Doklad
             cm.Parameters.AddWithValue("@Uzivatel", CurrentConnection.mdCurrent.User.ID)
             cm.Parameters.AddWithValue("@Origin", Options.IDOriginDocument)
             cm.Parameters.AddWithValue("@TypCeny", CInt(Enums.TypCeny.S_Dani))
-            Return CInt(cm.ExecuteScalar)
+            Dim NoveID As Integer = CInt(cm.ExecuteScalar)
+            If Options.CisloDokladu <> "" Then ZapsatSloupec(NoveID, "Cislo_Dokladu", Options.CisloDokladu)
+            Return NoveID
         Finally
             Database.Close(cm)
         End Try

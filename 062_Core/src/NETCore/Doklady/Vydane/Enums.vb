@@ -67,6 +67,9 @@ Namespace NETCore.Doklady.Vydane.Enums
         FakturaZaBody = 51
         ''' <summary>Zadny druh (seznam dodacich listu 009).</summary>
         Nedefinovano = Nedefinovan
+        ''' <summary>Druh, ktery PCLDoklady.Add (052) dava volbe Faktura za body dialogu frmAddDoklad.</summary>
+        Pohledavka_Mimo_IS = FakturaZaBody
+        ZalohovaFaktura = FakturaZalohova
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
@@ -130,6 +133,16 @@ Namespace NETCore.Doklady.Vydane.Enums
         Vydejka = VydejkaDodaciList
         VydejkaZahranicni = VydejkaAN
         VydejkaBezDPH = 52
+        ''' <summary>Tiskopisy paragonu, zalohove faktury a dobropisu (052 Tisk_Paragon, Tisk_FakturaZalohova, Tisk_Dobropis).</summary>
+        Vydej_Paragon = 120
+        VydejProUcet_Paragon = 121
+        Vydej_ZalohovaFaktura = ZalohovaFakturaVydana
+        Vydej_ZalohovaFakturaEN = 122
+        Vydej_ZalohovaFaktura_Ucetnictvi = 123
+        VP_Adobropis = 124
+        VP_Adobropis_Zahranicni_bezDPH = 125
+        VP_Adobropis_Zahranicni = 126
+        VP_Faktura = tiskFakturaProUcetni
     End Enum
 
     ''' <summary>Ceny dokladu (DOKLADY.TypCeny): s dani nebo bez dane.</summary>

@@ -142,5 +142,41 @@ Public Class Polozka
         End Try
     End Function
 
+    ''' <summary>
+    ''' Zkopiruje polozku IDPolozka na doklad IDDoklad (dobropis, 052 Add_Polozka_Dobropis_Editor) bez
+    ''' vydejky; Mnozstvi 0 je cele mnozstvi puvodni polozky.
+    ''' </summary>
+    Public Shared Function CopyItemOut(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDPolozka As Integer, ByVal IDDoklad As Integer, ByVal Negate As Boolean,
+                                       ByVal SlevaProcenta As Double, ByVal IDProdejce As Integer, ByVal IDReklamace As Integer, ByVal Mnozstvi As Double) As Integer
+        If Mnozstvi = 0 Then
+            Dim cm As New SqlCommand("SELECT Mnozstvi_Vydej FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", IDPolozka)
+                Mnozstvi = Val(cm.ExecuteScalar & "")
+            Finally
+                Database.Close(cm)
+            End Try
+        End If
+        Return CopyItemOut(Session, IDPolozka, IDDoklad, Negate, -1, False, SlevaProcenta, IDProdejce, IDReklamace, Mnozstvi)
+    End Function
+
+    ''' <summary>
+    ''' Cenova korekce (052 frmPrehledProdeje, dobropis korekce ceny): polozka typu Korekce dokladu
+    ''' IDDoklad v mnozstvi 1 s castkou Castka, s odkazem na puvodni polozku IDOriginItem. Vraci ID polozky.
+    ''' </summary>
+    Public Shared Function CreateItemPriceCorrection(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Castka As Double, ByVal IDOriginItem As Integer) As Integer
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_MJ, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Poznamka, ID_OriginItem) " &
+                                 "SELECT @Doklad, @Typ, ID_Produkt, ID_MJ, 1, @Castka, @Castka, @Castka, Poznamka, ID FROM DOKLADY_Polozky WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Doklad", IDDoklad)
+            cm.Parameters.AddWithValue("@Typ", CInt(Enums.TypPolozky.Korekce))
+            cm.Parameters.AddWithValue("@Castka", Castka)
+            cm.Parameters.AddWithValue("@ID", IDOriginItem)
+            Return CInt(Val(cm.ExecuteScalar & ""))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
 End Class
 End Namespace

@@ -14,5 +14,6 @@ Public Enum PaymentMethods
     Kartou = 6
     Geis = 7
     Paypal = 8
+    Card = Karta
 End Enum
 End Namespace

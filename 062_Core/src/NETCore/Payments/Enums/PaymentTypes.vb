@@ -16,5 +16,11 @@ Public Enum PaymentTypes
     ' Kontaktni centrum (016): popisek formy uhrady partnera.
     CashMoney = Cash
     Transfers = BankTransfer
+    ' Vychozi forma uhrady v editorech vydanych dokladu (052): paragon hotove, ostatni prevodem.
+    Vydej = Cash
+    ReceivedInvoice = BankTransfer
+    FaktureZalohova = BankTransfer
+    Incoming = BankTransfer
+    Pohledavka = BankTransfer
 End Enum
 End Namespace

@@ -40,5 +40,7 @@ Public Enum UserTypes
     Support = Employee
     ''' <summary>Vyrizujici nabidky odberateli (036): vsechny osoby, jako All.</summary>
     SupervisorUser = All
+    ''' <summary>Ridici rozvozu (tisk paragonu a dobropisu 052), jako RidicKurýr.</summary>
+    Ridic = 5
 End Enum
 End Namespace

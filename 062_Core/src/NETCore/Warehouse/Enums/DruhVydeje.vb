@@ -24,5 +24,7 @@ Public Enum DruhVydeje
     Faktura = 1
     ''' <summary>Dodaci list odberateli (refakturace EDI automatu 023).</summary>
     DodaciList = 1
+    ''' <summary>Vydejka polozek fakturovanych z prehledu prodeje (052 frmPrehledProdeje).</summary>
+    VydejkaProFakturu = 1
 End Enum
 End Namespace

@@ -1,0 +1,47 @@
+Imports System.Data.SqlClient
+Namespace NETCore.Warehouse
+Partial Public Class Polozka
+
+    ''' <summary>Storno vydeje (052 frmPrehledProdeje): doklad storna polozky (DOKLADY_Polozky.ID_Storno); -1 bez storna.</summary>
+    Public Shared Property IDStorno(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota_h052g("ID_Storno", ID) & ""))
+        End Get
+        Set(ByVal value As Integer)
+            Zapsat_h052g("ID_Storno", ID, value)
+        End Set
+    End Property
+
+    ''' <summary>Polozka, s niz je polozka svazana stornem vydeje (DOKLADY_Polozky.ID_StornoItem).</summary>
+    Public Shared Property IDStornoItem(ByVal ID As Integer) As Integer
+        Get
+            Return CInt(Val(Hodnota_h052g("ID_StornoItem", ID) & ""))
+        End Get
+        Set(ByVal value As Integer)
+            Zapsat_h052g("ID_StornoItem", ID, value)
+        End Set
+    End Property
+
+    Private Shared Function Hodnota_h052g(ByVal Sloupec As String, ByVal ID As Integer) As Object
+        Dim cm As New SqlCommand("SELECT isnull(" & Sloupec & ",-1) FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", ID)
+            Return cm.ExecuteScalar
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+
+    Private Shared Sub Zapsat_h052g(ByVal Sloupec As String, ByVal ID As Integer, ByVal Hodnota As Integer)
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET " & Sloupec & "=@H WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@H", Hodnota)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Finally
+            Database.Close(cm)
+        End Try
+    End Sub
+
+End Class
+End Namespace
