@@ -151,9 +151,10 @@ Public Class Doklad
 
     ''' <summary>
     ''' Polozky dokladu, ktere jeste nejsou na skladovem dokladu, zapise na novou vydejku skladu
-    ''' relace (vydejka patri k dokladu). Vraci ID vydejky; -1, kdyz nebylo co zapsat.
+    ''' relace (vydejka patri k dokladu). Vraci, zda je doklad zapsany (i kdyz nebylo co zapsat), jak to
+    ''' cte editor dokladu.
     ''' </summary>
-    Public Shared Function ZapsatNaSklad(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal Zpracovat As Boolean) As Integer
+    Public Shared Function ZapsatNaSklad(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal Zpracovat As Boolean) As Boolean
         Dim Polozky As New DataTable
         Dim cm As New SqlCommand("SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
         Try
@@ -162,7 +163,7 @@ Public Class Doklad
         Finally
             Database.Close(cm)
         End Try
-        If Polozky.Rows.Count = 0 Then Return -1
+        If Polozky.Rows.Count = 0 Then Return True
         Dim IDPartner As Integer = CInt(Val(Hodnota("ID_Kontakt", ID) & ""))
         Dim IDVydejka As Integer = Warehouse.Vydejka.Create(Session, IDPartner, IDPartner, Warehouse.Enums.DruhVydeje.VratkaOdZakaznika, Session.IDSklad, False, -1)
         cm = New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Prijemka=@Vydejka WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
@@ -174,7 +175,7 @@ Public Class Doklad
             Database.Close(cm)
         End Try
         Warehouse.Vydejka.IDDoklad(IDVydejka) = ID
-        Return IDVydejka
+        Return IDVydejka > 0
     End Function
 
     ''' <summary>Ridic rozvozu dokladu (DOKLADY.Rozvoz_IDRidic); -1 bez ridice.</summary>

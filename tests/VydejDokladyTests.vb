@@ -1,0 +1,190 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Core.NETCore.Doklady.Vydane
+
+''' <summary>
+''' 052 Vydej, documents made through PCLDoklady as 020's MapClasses hands it to Core
+''' (Doklad.SetNew): the document-kind dialog frmAddDoklad, the advance-invoice, credit-note and
+''' receipt editors with an item added through their item list (ctlPolozkyDokladu), saved on OK and
+''' reopened through Doklad.GetNew.Open; the receipt printed and paid in Tisk_Paragon.
+''' </summary>
+<Collection("Start")>
+Public Class VydejDokladyTests
+    Implements IDisposable
+
+    Private ReadOnly Partner As Integer
+    ''' <summary>Messages shown while a test ran (answered Yes) and other windows (closed).</summary>
+    Private ReadOnly Zpravy As New List(Of String)
+    ''' <summary>The option frmAddDoklad picks (Opt_Type_1 ... Opt_Type_6).</summary>
+    Private Volba As String
+    ''' <summary>What is done in a document editor when it opens.</summary>
+    Private Editor As Action(Of Form)
+    ''' <summary>What is done in the receipt print Tisk_Paragon when it opens.</summary>
+    Private Tisk As Action(Of Form)
+    Private ReadOnly Predtim As IxlezaInterface_Doklady = Doklad.GetNew
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CoreProperties.CoreInfo.State = Core.Enums.SystemState.AP_WORKING
+        ' As 020's MapClasses hands it in.
+        Doklad.SetNew(IxleZa.Vydej.PCLDoklady.GetNew)
+        Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Mena) VALUES (N'T052G odběratel', 0, 1) SELECT SCOPE_IDENTITY()"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim Doklady = "(SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")"
+        Value("DELETE FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", Partner)
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", Partner)
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+        Doklad.SetNew(Predtim)
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action; each modal window it opens is handled once: frmAddDoklad picks Volba for the
+    ''' partner, an editor runs Editor, the receipt print runs Tisk, a text item's dialog enters a
+    ''' service of 2 x 150, a message box is noted and answered Yes, any other window is closed.
+    ''' </summary>
+    Private Sub Ridit(Action As Action)
+        Dim Videno As New List(Of Form)
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not Videno.Contains(x))
+                                      If f Is Nothing Then Return
+                                      Videno.Add(f)
+                                      f.BeginInvoke(New MethodInvoker(Sub() Krok(f)))
+                                  End Sub
+            Tick.Start()
+            Action()
+            Application.DoEvents()
+            Tick.Stop()
+        End Using
+    End Sub
+
+    Private Sub Krok(f As Form)
+        If TypeOf f Is IxleZa.Vydej.frmAddDoklad Then
+            Assert.Equal(Partner, Find(Of Ixleza.Partneri.ctlPartner)(f, "AX_Zakaznik1").IDKontakt)
+            Find(Of RadioButton)(f, Volba).Checked = True
+            Find(Of Button)(f, "BtnOK").PerformClick()
+        ElseIf TypeOf f Is IxleZa.Vydej.Tisk_Paragon Then
+            Tisk(f)
+        ElseIf TypeOf f Is IxleZa.Vydej.Add_Polozka_text Then
+            Find(Of Control)(f, "TxtPolozka").Text = "Servis"
+            Dim Ceny = Find(Of IxleZa.Vydej.ctlCeny)(f, "CtlCeny1")
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboSazbaDPH").Value = 1
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboMJednotky").Value = 3
+            Ceny.Mnozstvi = 2
+            Ceny.CenaMO = 150
+            Find(Of Button)(f, "BtnOK").PerformClick()
+        ElseIf f.GetType.Name.Contains("MessageBox") Then
+            Zpravy.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+            f.DialogResult = DialogResult.Yes
+        ElseIf f.GetType.Namespace = "IxleZa.Vydej" AndAlso f.GetType.Name.StartsWith("Doklad_") Then
+            Editor(f)
+        Else
+            Zpravy.Add(f.GetType.Name & ": " & f.Text)
+            f.Close()
+        End If
+    End Sub
+
+    ''' <summary>The editor's item list: a text item added through its dialog, then the note typed.</summary>
+    Private Shared Sub PolozkaAPoznamka(f As Form, Seznam As String, Poznamka As String)
+        Dim Polozky = Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(f, Seznam)
+        Polozky.Add(Enums.TypPolozky.Text)
+        Cekej(Function() Find(Of Core.IxleZaGrid)(Polozky, "Grd").Rows.Count = 1)
+        Find(Of Control)(f, "TxtPoznamka").Text = Poznamka
+    End Sub
+
+    ''' <summary>The document PCLDoklady.Add made for the partner.</summary>
+    Private Function Novy() As Integer
+        Return CInt(Value("SELECT max(ID) FROM DOKLADY WHERE ID_Kontakt=@ID", Partner))
+    End Function
+
+    ''' <summary>
+    ''' VYDANE_DOKL_SEZNAM's Add (PCLDoklady.Add) of an advance invoice: the kind picked in
+    ''' frmAddDoklad, a service item added in Doklad_FakturaZalohova and saved with the note on OK;
+    ''' reopened through Doklad.GetNew.Open in the same editor with its item.
+    ''' </summary>
+    <Fact>
+    Public Sub Add_MakesAnAdvanceInvoiceInItsEditorThenReopened()
+        Volba = "Opt_Type_2"
+        Dim Otevreno As Type = Nothing
+        Editor = Sub(f)
+                     Otevreno = f.GetType
+                     PolozkaAPoznamka(f, "Polozky", "Záloha na servis")
+                     Find(Of Button)(f, "BtnOK").PerformClick()
+                 End Sub
+        Dim R As Integer
+        Ridit(Sub() R = Doklad.GetNew.Add(Partner))
+        Dim ID = Novy()
+        Assert.Equal(ID, R)
+        Assert.Equal(GetType(IxleZa.Vydej.Doklad_FakturaZalohova), Otevreno)
+        Assert.Equal(CInt(Enums.Druhy.FakturaZalohova), CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal("Záloha na servis", CStr(Value("SELECT Poznamka FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal(300.0, CDbl(Value("SELECT sum(Cena_Celkem_PoSleve) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND Nazev_2=N'Servis'", ID)))
+        Assert.Empty(Zpravy)
+
+        Dim Radky As Integer = -1
+        Editor = Sub(f)
+                     Otevreno = f.GetType
+                     Dim Grd = Find(Of Core.IxleZaGrid)(Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(f, "Polozky"), "Grd")
+                     Cekej(Function() Grd.Rows.Count > 0)
+                     Radky = Grd.Rows.Count
+                     Find(Of Button)(f, "BtnStorno").PerformClick()
+                 End Sub
+        Otevreno = Nothing
+        Dim Otevren As Boolean
+        Ridit(Sub() Otevren = Doklad.GetNew.Open(ID))
+        Assert.True(Otevren)
+        Assert.Equal(GetType(IxleZa.Vydej.Doklad_FakturaZalohova), Otevreno)
+        Assert.Equal(1, Radky)
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID=@ID", ID)))
+    End Sub
+
+    ''' <summary>
+    ''' A receipt made through PCLDoklady.Add (Doklad_Paragon), printed from its editor in
+    ''' Tisk_Paragon (the form of print group 11 to the print server's queue) and paid in cash in
+    ''' the user's cash register, then saved on OK.
+    ''' </summary>
+    <Fact>
+    Public Sub Add_MakesAReceiptPrintedAndPaidInCash()
+        Dim Pokladna = Value("SELECT Is_Pokladna FROM UZIVATELE WHERE ID=1")
+        Dim IDReport = CInt(Value("INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies) VALUES (11, N'Paragon test 052', 0, 1); SELECT SCOPE_IDENTITY()"))
+        Dim IDPokladni = CInt(Value("INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies) VALUES (20, N'Příjmový doklad test 052g', 0, 1); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("UPDATE UZIVATELE SET Is_Pokladna=1 WHERE ID=1")
+            Volba = "Opt_Type_4"
+            Dim Otevreno As Type = Nothing
+            Editor = Sub(f)
+                         Otevreno = f.GetType
+                         PolozkaAPoznamka(f, "CtlPolozkyDokladu1", "Hotově na prodejně")
+                         Find(Of Button)(f, "Button1").PerformClick()
+                         Find(Of Button)(f, "BtnOK").PerformClick()
+                     End Sub
+            Tisk = Sub(f)
+                       Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(f, "CboDokument").Value = IDReport
+                       Find(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(f, "chkDontPrintDocumentProUcetnictvi").Checked = True
+                       Find(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(f, "ChkDodList").Checked = False
+                       Find(Of RadioButton)(f, "optUhradaPokladna").Checked = True
+                       Find(Of Button)(f, "BtnTisk").PerformClick()
+                   End Sub
+            Ridit(Sub() Doklad.GetNew.Add(Partner))
+            Dim ID = Novy()
+            Assert.Equal(GetType(IxleZa.Vydej.Doklad_Paragon), Otevreno)
+            Assert.Equal(CInt(Enums.Druhy.Paragon), CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID=@ID", ID)))
+            Assert.Equal("Hotově na prodejně", CStr(Value("SELECT Poznamka FROM DOKLADY WHERE ID=@ID", ID)))
+            Assert.Equal(CStr(ID), CStr(Value("SELECT ReportQry FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID", IDReport)))
+            Assert.Equal(1, CInt(Value("SELECT Printed FROM DOKLADY WHERE ID=@ID", ID)))
+            Assert.Equal(300.0, CDbl(Value("SELECT Castka FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad=@ID", ID)))
+            Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(ID).Uhrada)
+            Assert.Empty(Zpravy)
+        Finally
+            Value("UPDATE UZIVATELE SET Is_Pokladna=" & If(IsDBNull(Pokladna), "NULL", CStr(Pokladna)) & " WHERE ID=1")
+            Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report IN (@ID, " & IDPokladni & "); DELETE FROM PRINT_Report WHERE ID IN (@ID, " & IDPokladni & ")", IDReport)
+        End Try
+    End Sub
+End Class
