@@ -5,9 +5,9 @@ Imports Core.NETCore.Doklady.Vydane
 
 ''' <summary>
 ''' 052 Vydej, documents made through PCLDoklady as 020's MapClasses hands it to Core
-''' (Doklad.SetNew): the document-kind dialog frmAddDoklad, the advance-invoice, credit-note and
+''' (Doklad.SetNew): the document-kind dialog frmAddDoklad, the advance-invoice and
 ''' receipt editors with an item added through their item list (ctlPolozkyDokladu), saved on OK and
-''' reopened through Doklad.GetNew.Open; the receipt printed and paid in Tisk_Paragon.
+''' reopened through Doklad.GetNew.Open; the receipt printed and paid in Tisk_Paragon; Storno's refusals.
 ''' </summary>
 <Collection("Start")>
 Public Class VydejDokladyTests
@@ -37,6 +37,7 @@ Public Class VydejDokladyTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Dim Doklady = "(SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")"
         Value("DELETE FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN " & Doklady)
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN " & Doklady)
         Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", Partner)
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", Partner)
@@ -72,6 +73,8 @@ Public Class VydejDokladyTests
             Find(Of Button)(f, "BtnOK").PerformClick()
         ElseIf TypeOf f Is IxleZa.Vydej.Tisk_Paragon Then
             Tisk(f)
+        ElseIf TypeOf f Is IxleZa.Vydej.Doklad_Storno Then
+            Editor(f)
         ElseIf TypeOf f Is IxleZa.Vydej.Add_Polozka_text Then
             Find(Of Control)(f, "TxtPolozka").Text = "Servis"
             Dim Ceny = Find(Of IxleZa.Vydej.ctlCeny)(f, "CtlCeny1")
@@ -186,5 +189,28 @@ Public Class VydejDokladyTests
             Value("UPDATE UZIVATELE SET Is_Pokladna=" & If(IsDBNull(Pokladna), "NULL", CStr(Pokladna)) & " WHERE ID=1")
             Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report IN (@ID, " & IDPokladni & "); DELETE FROM PRINT_Report WHERE ID IN (@ID, " & IDPokladni & ")", IDReport)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' PCLDoklady.Storno refuses a paid invoice with a message and no storno dialog; a paid receipt
+    ''' goes on to the storno dialog (Doklad_Storno), which closed without OK stornoes nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub Storno_RefusesAPaidInvoiceButNotAPaidReceipt()
+        Dim Dialogy As New List(Of Type)
+        Editor = Sub(f)
+                     Dialogy.Add(f.GetType)
+                     f.Close()
+                 End Sub
+        For Each Druh In {Enums.Druhy.Faktura, Enums.Druhy.Paragon}
+            Dim ID = Doklad.Create(New Doklad.CreateOptions With {.DruhDokladu = Druh, .IDPartner = Partner, .IDPrijemce = Partner})
+            Value("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka) VALUES (@ID, getdate(), 100)", ID)
+            Dim R As Boolean = True
+            Ridit(Sub() R = Doklad.GetNew.Storno(ID))
+            Assert.False(R)
+            Assert.Equal(0, CInt(Value("SELECT isnull(Je_Storno,0) FROM DOKLADY WHERE ID=@ID", ID)))
+        Next
+        Assert.Single(Zpravy)
+        Assert.Equal({GetType(IxleZa.Vydej.Doklad_Storno)}, Dialogy)
     End Sub
 End Class
