@@ -937,6 +937,10 @@ Public Class IFormMainBar
         ' Autorizace uvolneni (020 dpReleaseAuthorizeForm): letosni rok.
         Current_Year = ThisYear
         Tento_rok = ThisYear
+        ' Jmena rozsahu z designeru editoru a prehledu vydanych dokladu (052).
+        This_Year = ThisYear
+        CurrentWeekDays = ThisWeek
+        MonthStart = CurrentMonth
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -96,4 +96,6 @@ Public Enum SearchOptions
     StartsWith = StartWith
     ' Editor objednavky odberatele (053): bez hledani, jako StartWith.
     Off = StartWith
+    ' Pohledavka mimo system (052): hledani podle ID dokladu, presne.
+    ID = Exact
 End Enum

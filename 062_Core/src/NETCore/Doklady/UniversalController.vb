@@ -29,6 +29,8 @@ Public Class UniversalController
         Ve_zpracovani = 3
         ''' <summary>Uhrazeno pri prodeji v pokladne (paragon uhrazeny pokladnim dokladem).</summary>
         UhrazenoVPokladne = 4
+        ''' <summary>Uhrazen zcela, nebo je uhrada zahajena (prikaz k uhrade); tisk dobropisu (052).</summary>
+        UhrazenZcelaTeduZahajen = 5
     End Enum
 
     ''' <summary>Zpracovani zavazku: ve zpracovani (je k nemu prikaz) nebo ne.</summary>
@@ -229,10 +231,28 @@ Public Class UniversalController
             NastavSloupec("StavObsahu", ID, value)
         End Set
     End Property
-    ''' <summary>Prijaty doklad je zavazek (vydany pohledavka) mimo IS (DOKLADY.Je_MimoIS).</summary>
-    Public Shared Function JePohledavkaZavazekMimoIS(ByVal ID As Integer) As Boolean
-        Return Val(Hodnota("Je_MimoIS", ID) & "") = 1
-    End Function
+    ''' <summary>Doklad je pohledavka nebo zavazek vedeny mimo system (DOKLADY.Je_MimoIS, zapisuje i Prijate.Doklad.Create); 052 PCLDoklady ho otevira v Doklad_PohledavkaMimoIS.</summary>
+    Public Shared Property JePohledavkaZavazekMimoIS(ByVal ID As Integer) As Boolean
+        Get
+            Dim Cmd As New SqlCommand("SELECT isnull(Je_MimoIS,0) FROM DOKLADY WHERE ID=@ID", Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@ID", ID)
+                Return Val(Cmd.ExecuteScalar & "") <> 0
+            Finally
+                Database.Close(Cmd)
+            End Try
+        End Get
+        Set(ByVal value As Boolean)
+            Dim Cmd As New SqlCommand("UPDATE DOKLADY SET Je_MimoIS=@V WHERE ID=@ID", Database.Connection)
+            Try
+                Cmd.Parameters.AddWithValue("@V", If(value, 1, 0))
+                Cmd.Parameters.AddWithValue("@ID", ID)
+                Cmd.ExecuteNonQuery()
+            Finally
+                Database.Close(Cmd)
+            End Try
+        End Set
+    End Property
 
     ''' <summary>Sklad dokladu (DOKLADY.ID_Sklad); -1 bez skladu.</summary>
     Public Shared Function IDSklad(ByVal ID As Integer) As Integer

@@ -121,5 +121,10 @@ Public Class UI
     Public Shared Function GetMessageRecipientsByBranch(ByVal IDStredisko As Integer, ByVal Druh As Communicator.Enums.MessageType) As List(Of Integer)
         Return Global.Core.Shared.Uzivatele.UI.GetMessageRecipientsByBranch(IDStredisko)
     End Function
+    ''' <summary>Naplni combo osobami daneho druhu bez archivovanych a skrytych, bez prazdne polozky (tisk paragonu 052).</summary>
+    Public Shared Sub FillListOfUsers(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDVybrany As Integer, ByVal Typ As Enums.UserTypes)
+        FillListOfUsers(Cbo, IDVybrany, Typ, False, False, False)
+    End Sub
+
 End Class
 End Namespace

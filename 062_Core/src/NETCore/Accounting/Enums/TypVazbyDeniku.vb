@@ -15,5 +15,7 @@ Public Enum TypVazbyDeniku
     Vydejka = Prijemka
     ' Jak je jmenuji okna prijatych dokladu (009).
     DoklZaloha = FinancniCeny
+    ''' <summary>Vydany doklad (DOKLADY.ID), jehoz denik ukazuje editor paragonu (052).</summary>
+    VydanyDoklad = FinancniCeny
 End Enum
 End Namespace

@@ -91,7 +91,7 @@ Public Class Doklad
     ''' relace; vraci jeho ID.
     ''' </summary>
     Public Shared Function Create(ByVal Options As CreateOptions) As Integer
-        Dim Session = CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Dim Session = If(Options.CSI, CurrentConnection.mdCurrent.GetCurrentSessionInfo)
         Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Stredisko, ID_Sklad, ID_Uzivatel, ID_OriginDocument, ID_Mena_Cizi, TypCeny, Castka_Celkem, Datum_Splatnost, Datum_ZdanPlneni, Kurz2, UCT_Mesic, UCT_Rok, ID_Doprava) " &
                                  "VALUES (@Typ, @Druh, GETDATE(), @Partner, @Prijemce, @Forma, @Stredisko, @Sklad, @Uzivatel, @Origin, (SELECT ID_Mena_Cizi FROM DOKLADY WHERE ID=@Origin), @TypCeny, 0, GETDATE(), GETDATE(), 1, MONTH(GETDATE()), YEAR(GETDATE()), -1) SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
@@ -105,7 +105,9 @@ Public Class Doklad
             cm.Parameters.AddWithValue("@Uzivatel", CurrentConnection.mdCurrent.User.ID)
             cm.Parameters.AddWithValue("@Origin", Options.IDOriginDocument)
             cm.Parameters.AddWithValue("@TypCeny", CInt(Enums.TypCeny.S_Dani))
-            Return CInt(cm.ExecuteScalar)
+            Dim NoveID As Integer = CInt(cm.ExecuteScalar)
+            If Options.CisloDokladu <> "" Then ZapsatSloupec(NoveID, "Cislo_Dokladu", Options.CisloDokladu)
+            Return NoveID
         Finally
             Database.Close(cm)
         End Try
@@ -149,9 +151,10 @@ Public Class Doklad
 
     ''' <summary>
     ''' Polozky dokladu, ktere jeste nejsou na skladovem dokladu, zapise na novou vydejku skladu
-    ''' relace (vydejka patri k dokladu). Vraci ID vydejky; -1, kdyz nebylo co zapsat.
+    ''' relace (vydejka patri k dokladu). Vraci, zda je doklad zapsany (i kdyz nebylo co zapsat), jak to
+    ''' cte editor dokladu.
     ''' </summary>
-    Public Shared Function ZapsatNaSklad(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal Zpracovat As Boolean) As Integer
+    Public Shared Function ZapsatNaSklad(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal Zpracovat As Boolean) As Boolean
         Dim Polozky As New DataTable
         Dim cm As New SqlCommand("SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
         Try
@@ -160,7 +163,7 @@ Public Class Doklad
         Finally
             Database.Close(cm)
         End Try
-        If Polozky.Rows.Count = 0 Then Return -1
+        If Polozky.Rows.Count = 0 Then Return True
         Dim IDPartner As Integer = CInt(Val(Hodnota("ID_Kontakt", ID) & ""))
         Dim IDVydejka As Integer = Warehouse.Vydejka.Create(Session, IDPartner, IDPartner, Warehouse.Enums.DruhVydeje.VratkaOdZakaznika, Session.IDSklad, False, -1)
         cm = New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Prijemka=@Vydejka WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
@@ -172,7 +175,7 @@ Public Class Doklad
             Database.Close(cm)
         End Try
         Warehouse.Vydejka.IDDoklad(IDVydejka) = ID
-        Return IDVydejka
+        Return IDVydejka > 0
     End Function
 
     ''' <summary>Ridic rozvozu dokladu (DOKLADY.Rozvoz_IDRidic); -1 bez ridice.</summary>

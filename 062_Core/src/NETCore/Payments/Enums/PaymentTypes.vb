@@ -20,5 +20,11 @@ Public Enum PaymentTypes
     Doklad = All
     Prijata = All
     Recieved = All
+    ' Vychozi forma uhrady v editorech vydanych dokladu (052): paragon hotove, ostatni prevodem.
+    Vydej = Cash
+    ReceivedInvoice = BankTransfer
+    FaktureZalohova = BankTransfer
+    Incoming = BankTransfer
+    Pohledavka = BankTransfer
 End Enum
 End Namespace
