@@ -74,7 +74,6 @@ Public Enum AttachDocType
     Dodavatel = Dokument
     ''' <summary>Prilohy vydaneho dokladu v editorech zalohove faktury, dobropisu, paragonu, faktury za body a pohledavky (052).</summary>
     IssuedInvoice = Dokument
-    DOKLADY = Dokument
     _Default = Dokument
     _Neurceno = Undefined
 End Enum
