@@ -112,6 +112,9 @@ Public Class IFormButton
         Office2007Blue = Blue
         Office2007Black = Silver
         Office2010Black = Silver
+        ' Jmena z designeru 022.
+        Vertical = Silver
+        Office2010Blue = Blue
     End Enum
 
     Public Enum ButtonState

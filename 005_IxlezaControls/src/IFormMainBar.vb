@@ -934,6 +934,8 @@ Public Class IFormMainBar
         ' Editor vydejky (052): rocni rozsah, jako posledni rok.
         Roky = LastYear
         Mount = Month
+        LastSevenDays = LastWeek
+        NextDays = LastDay
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -12,6 +12,8 @@ Public Class NForm
         Disabled = _none
         ' Hledani v OE ceniku (016, GetOEItem): Enter obslouzi ovladaci prvek sam.
         HandleControl = _none
+        ' Jmeno z designeru 022 (frmPropertyEditor): Enter potvrdi dialog.
+        SendClick = _ConfirmDialog
     End Enum
 
 #Region "Local Variables"

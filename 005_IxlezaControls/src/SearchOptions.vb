@@ -91,4 +91,6 @@ Public Enum SearchOptions
     StringEquals = Exact
     ' Kontaktni centrum (016, frmContactCenter_Retail): obecne hledani, kdekoli v textu.
     adGeneral = Contains
+    ''' <summary>Karta skupiny (022): bez hledani, jako StartWith.</summary>
+    NoSearch = StartWith
 End Enum

@@ -7,6 +7,7 @@ Imports Ixleza.Scheduler
 Imports Ixleza.ZakazkovyRezim
 Imports Ixleza.Dodavatele
 Imports Core.NETCore.Catalogs
+Imports UI = Ixleza.Controls.UI
 Imports Core.Shared
 Imports Core.Shared.NETCore.Produkty.Enums
 Imports Infragistics.Win.UltraWinTabControl

@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win.UltraWinToolbars
 Imports Ixleza
+Imports Ixleza.Controls
 
 
 Public Class AX_VazbyTecDoc

@@ -49,7 +49,7 @@ Public Class Add_SkupinaEAN
     Private Function Verify() As Boolean
         ' A value of only spaces counts as empty, matching the trimmed text that gets saved.
         If Trim(txtBarCode.Text).Length = 0 Then
-            Ixleza.Controls.UI.MsgboxTranslated(Win.Translator.LocalizedString(968), MsgBoxStyle.Information)
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(968), MsgBoxStyle.Information)
             Return False
         End If
 

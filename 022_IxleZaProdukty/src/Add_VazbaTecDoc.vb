@@ -1,3 +1,4 @@
+Imports UI = Ixleza.Controls.UI
 Imports Core.NETCore.Catalogs.Tecdoc
 Imports Ixleza.Controls
 Imports Core.NETCore.UI

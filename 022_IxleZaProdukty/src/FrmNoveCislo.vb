@@ -428,7 +428,7 @@ Public Class FrmNoveCislo
     End Sub
     Public Property OpenNewCardUserSettings() As Integer
         Get
-            Dim cmd As New SqlClient.SqlCommand("SELECT  isnull(SET_VALUE, 1) from GLOBAL_Setting_User with (nolock) where SET_ID = " & 910012808 & "and SET_IDUser = " & mdCurrent.User.ID, Connection)
+            Dim cmd As New SqlClient.SqlCommand("SELECT  isnull(SET_VALUE, 1) from GLOBAL_Setting_User with (nolock) where SET_ID = " & 910012808 & "and SET_IDUser = " & mdCurrent.User.ID, Core.NETCore.Database.Connection)
             ' A missing row makes ExecuteScalar return Nothing, and Val of an empty string gives
             ' 0; a row with a NULL value gives 1 through isnull.
             Dim Hodnota As Integer = Val(cmd.ExecuteScalar & "")
@@ -439,7 +439,7 @@ Public Class FrmNoveCislo
             ' VerifySetID runs first because the UPDATE below changes nothing when the user has no
             ' row for this setting.
             Call Core.Setting.Service.VerifySetID(910012808, mdCurrent.User.ID, "1") 'sets possibly not created
-            Dim cmd As New SqlClient.SqlCommand("UPDATE GLOBAL_Setting_User SET SET_VALUE='" & value & "', SET_IDUser=" & mdCurrent.User.ID & " where SET_ID = " & 910012808 & " and SET_IDUser = " & mdCurrent.User.ID, Connection)
+            Dim cmd As New SqlClient.SqlCommand("UPDATE GLOBAL_Setting_User SET SET_VALUE='" & value & "', SET_IDUser=" & mdCurrent.User.ID & " where SET_ID = " & 910012808 & " and SET_IDUser = " & mdCurrent.User.ID, Core.NETCore.Database.Connection)
             cmd.ExecuteNonQuery()
             Core.NETCore.Database.Close(cmd)
         End Set

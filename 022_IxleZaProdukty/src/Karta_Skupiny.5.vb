@@ -6,6 +6,7 @@ Imports Infragistics.Win.UltraWinTree
 Imports Infragistics.Win.UltraWinTabControl
 
 Imports Tagy = Core.NETCore
+Imports Ixleza.Controls
 
 Partial Public Class Karta_Skupiny
     Inherits Ixleza.Controls.IForm
@@ -19,7 +20,7 @@ Partial Public Class Karta_Skupiny
     ''' </summary>
     Private Sub Synaptic_Sklad_Podprodukty1_OnAdd(ByRef Cancel As Boolean) Handles ctlProdukty.OnAdd
         If AddNewMode Then
-            If UI.Msgbox(Translator.GetString(855), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            If UI.MsgboxTranslated(Translator.GetString(855), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Ulozit()
                 ' The save makes the row permanent, so clear the flag to stop a later Cancel close
                 ' from deleting it.
@@ -66,26 +67,26 @@ Partial Public Class Karta_Skupiny
     ''' </summary>
     Private Function ValidateForm() As Boolean
         If Trim(TxtKodZbozi.Text).Length = 0 Then
-            UI.Msgbox(Translator.GetString(856), MsgBoxStyle.Information)
+            UI.MsgboxTranslated(Translator.GetString(856), MsgBoxStyle.Information)
             TxtKodZbozi.Focus()
             Return False
         End If
         If Trim(txtTecDocBrand.Text).Length = 0 Then
-            UI.Msgbox(Translator.GetString(857), MsgBoxStyle.Information)
+            UI.MsgboxTranslated(Translator.GetString(857), MsgBoxStyle.Information)
             txtTecDocBrand.Focus()
             Return False
         End If
         ' The name's Tag must hold a number of at least 1. A missing or empty Tag gives Val("") =
         ' 0 and fails.
         If Val(TxtNazev.Tag & "") < 1 Then
-            UI.Msgbox(Translator.GetString(858), MsgBoxStyle.Information)
+            UI.MsgboxTranslated(Translator.GetString(858), MsgBoxStyle.Information)
             txtTecDocBrand.Focus()
             Return False
         End If
         ' Any positive ID returned for this code and brand is treated as a duplicate group, and
         ' the save is refused.
         If Core.NETCore.Produkty.Skupina.GetID(TxtKodZbozi.Text, txtTecDocBrand.Text, ID) > 0 Then
-            UI.Msgbox(Translator.GetString(859), MsgBoxStyle.Information)
+            UI.MsgboxTranslated(Translator.GetString(859), MsgBoxStyle.Information)
             TxtKodZbozi.Focus()
             Return False
         End If
@@ -133,7 +134,7 @@ Partial Public Class Karta_Skupiny
     Private Sub btnArchivace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnArchivace.Click
         ' A group that has not been saved yet cannot be archived.
         If AddNewMode Then
-            UI.Msgbox(Translator.GetString(860), MsgBoxStyle.Information)
+            UI.MsgboxTranslated(Translator.GetString(860), MsgBoxStyle.Information)
             Exit Sub
         End If
         Dim lFrm As New FrmArchivace(ID)

@@ -89,7 +89,7 @@ Public Class PCLSkupiny
                         Dim s As New Karta_Skupiny(AddSkupina, True)
                         ' A per-user setting decides whether the card is docked inside the main
                         ' window or opened as a separate window.
-                        If Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
+                        If Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
                             MainForm.GetNew.AddForm(s)
                         Else
                             If Form.ActiveForm IsNot Nothing Then
@@ -196,7 +196,7 @@ Public Class PCLSkupiny
                 ' group card.
                 If Not Core.NETCore.Produkty.UI.IsSubProduct(ID) Then
                     Dim k As New Karta_Skupiny(ID, False)
-                    If Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
+                    If Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
                         MainForm.GetNew.AddForm(k)
                     Else
                         If Form.ActiveForm IsNot Nothing Then
@@ -212,7 +212,7 @@ Public Class PCLSkupiny
                 Else
                     Dim K As New Karta_Produktu(ID)
 
-                    If Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
+                    If Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
                         MainForm.GetNew.AddForm(K)
                     Else
                         If Form.ActiveForm IsNot Nothing Then
@@ -228,7 +228,7 @@ Public Class PCLSkupiny
                 End If
             Case Core.NETCore.Produkty.Enums.TypKarty.Sluzba
                 Dim K As New Karta_Sluzba(ID, False)
-                If Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
+                If Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
                     MainForm.GetNew.AddForm(K)
                 Else
                     If Form.ActiveForm IsNot Nothing Then

@@ -52,7 +52,7 @@ Public Class SetEshopStructure
     Private Sub Ulozit()
         ' FolderName stays empty until a save, and then returns the name cut to 250 characters, as
         ' written to the database.
-        Me.iFolderName = Left(Me.txtFolderName.Text, 250)
+        Me.iFolderName = Strings.Left(Me.txtFolderName.Text, 250)
 
         Dim oComm As New SqlClient.SqlCommand("UPDATE SKLAD_Produkty_EshopStructure SET Nazev=@Nazev, " _
                                               & "Popis=@Popis, " _
@@ -61,7 +61,7 @@ Public Class SetEshopStructure
                                               & "OnStockOnly=@OnStockOnly" _
                                               & " WHERE ID=@ID", Database.Connection)
         oComm.Parameters.AddWithValue("@Nazev", Me.iFolderName)
-        oComm.Parameters.AddWithValue("@Popis", Left(Me.txtPopis.Text, 800))
+        oComm.Parameters.AddWithValue("@Popis", Strings.Left(Me.txtPopis.Text, 800))
         oComm.Parameters.AddWithValue("@SortIndex", Me.nmSortIndex.Value)
         oComm.Parameters.AddWithValue("@ShowBB", Val(Me.cboShowBB.SelectedItem.DataValue))
         oComm.Parameters.AddWithValue("@OnStockOnly", IIf(Me.chkOnlyOnStock.Checked, 1, 0))

@@ -66,7 +66,7 @@ Public Class Synaptic_Sluzby_Ceny
             ' filling the combo does not trigger a reload. If loading throws, Loaded stays False.
             Me.Loaded = True
         Catch ex As Exception
-            ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
             Core.NETCore.Database.Close(oPom)
         End Try
@@ -82,9 +82,9 @@ Public Class Synaptic_Sluzby_Ceny
             oCmd.CommandText = "UPDATE SKLAD_Produkty SET Cena_IndividualniNastaveni = " & If(ChkPrevzitOdDodavatele.Checked, 1, 0) & " WHERE ID=" & iIDProdukt
             oCmd.ExecuteNonQuery()
         Catch ex As Exception
-            ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
-            Database.Close(oCmd)
+            Core.NETCore.Database.Close(oCmd)
         End Try
 
     End Sub
@@ -137,18 +137,18 @@ Public Class Synaptic_Sluzby_Ceny
         Try
             Dim oDo As New DataSet
             Dim oDA As SqlClient.SqlDataAdapter
-            oDA = New SqlClient.SqlDataAdapter(sSQL, Database.Connection)
+            oDA = New SqlClient.SqlDataAdapter(sSQL, Core.NETCore.Database.Connection)
             oDA.SelectCommand.Parameters.AddWithValue("@ID_Area", oArea)
             oDA.Fill(oDo, "Tbl")
             Grd.SetDataBinding(oDo, "Tbl")
-            Database.Close(oDA)
+            Core.NETCore.Database.Close(oDA)
             ' Re-fires InitializeRow so the row shading is applied to the newly bound rows.
             Grd.Rows.Refresh(RefreshRow.FireInitializeRow)
 
             Set_Tlacitka()
 
         Catch ex As Exception
-            ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
@@ -169,10 +169,10 @@ Public Class Synaptic_Sluzby_Ceny
         Try
             Dim oDo As New DataSet
             Dim oDA As SqlClient.SqlDataAdapter
-            oDA = New SqlClient.SqlDataAdapter(sSQL, Database.Connection)
+            oDA = New SqlClient.SqlDataAdapter(sSQL, Core.NETCore.Database.Connection)
             oDA.Fill(oDo, "dTables")
             Grd.SetDataBinding(oDo, "dTables")
-            Database.Close(oDA)
+            Core.NETCore.Database.Close(oDA)
 
             Grd.DisplayLayout.Bands(0).Columns(0).Hidden = True
             Grd.DisplayLayout.Bands(0).Columns("Cizi_Kod").Header.Caption = "Cizí kód"
@@ -185,7 +185,7 @@ Public Class Synaptic_Sluzby_Ceny
             Set_Tlacitka()
 
         Catch ex As Exception
-            ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
@@ -331,17 +331,17 @@ Public Class Synaptic_Sluzby_Ceny
             ' area. After the reload the level is still listed, with an empty price.
             oCMD = New SqlClient.SqlCommand("DELETE FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=" & iIDProdukt & " AND " & _
                                             "      ID_Hladina=@ID_Hladina AND " & _
-                                            "       isnull(ID_Area,-1)=@ID_Area", Database.Connection)
+                                            "       isnull(ID_Area,-1)=@ID_Area", Core.NETCore.Database.Connection)
             ' Only the first selected row is used. With no selection Rows(0) throws, and the error
             ' goes to HandleErr.
             oCMD.Parameters.AddWithValue("@ID_Hladina", Grd.Selected.Rows(0).Cells("ID").Value)
             oCMD.Parameters.AddWithValue("@ID_Area", cboRegionlaniCenik.SelectedItem.DataValue)
             oCMD.ExecuteNonQuery()
-            Database.Close(oCMD)
+            Core.NETCore.Database.Close(oCMD)
 
             NacistCeny()
         Catch ex As Exception
-            ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
 
 

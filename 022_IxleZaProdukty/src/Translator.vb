@@ -17,4 +17,20 @@ Partial Public Class Translator
       TSaver.ActiveLanguage.ToString & ">")
     End Get
   End Property
+  ''' <summary>Text modulu c. IDString (jako LocalizedString).</summary>
+  Public Shared Function GetString(ByVal IDString As Integer) As String
+    Return LocalizedString(IDString)
+  End Function
+  ''' <summary>Text prelozeny slovnikem programu.</summary>
+  Public Shared Function GetString(ByVal Text As String) As String
+    Return Global.Core.Translator.LocalizedString(Text)
+  End Function
+  ''' <summary>SQL vyraz: nazev druhu katalogu (Core.NETCore.Catalogs.Enums.CatalogTypes) hodnoty Sloupec, pojmenovany Alias.</summary>
+  Public Shared Function TSQLCatalogType(ByVal Sloupec As String, ByVal [Alias] As String) As String
+    Dim s As String = "CASE " & Sloupec
+    For Each t As Global.Core.NETCore.Catalogs.Enums.CatalogTypes In [Enum].GetValues(GetType(Global.Core.NETCore.Catalogs.Enums.CatalogTypes))
+      s &= " WHEN " & CInt(t) & " THEN '" & t.ToString & "'"
+    Next
+    Return s & " ELSE '' END AS [" & [Alias] & "]"
+  End Function
 End Class

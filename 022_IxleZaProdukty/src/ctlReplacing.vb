@@ -1,3 +1,4 @@
+Imports Skupina = Core.NETCore.Produkty.Skupina
 Imports Infragistics.Win
 Imports Infragistics.Win.UltraWinListView
 Imports Ixleza.Controls.UI

@@ -144,7 +144,7 @@ Public Class ctlSkupinaEAN
         ' Keep ID in the query even though it is hidden, because Edit and Delete read it.
         e.Layout.Bands(0).Columns("ID").Hidden = True
 
-        e.Layout.Bands(0).Columns("BarCode").Header.Caption = LS(476) 'EAN
+        e.Layout.Bands(0).Columns("BarCode").Header.Caption = Translator.LocalizedString(476) 'EAN
     End Sub
 
 End Class

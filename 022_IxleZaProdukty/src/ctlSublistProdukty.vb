@@ -150,7 +150,7 @@ Partial Public Class ctlSublistProdukty
         Select Case e.Cell.Column.Key
             Case "Cizi_Kod"
                 If Val(e.Cell.Row.Cells("IDMinicross").Value & "") > 0 Then
-                    If Partneri.Partner.GetNew.SupplierEditCode(CInt(Val(e.Cell.Row.Cells("IDMinicross").Value & ""))) Then
+                    If Core.NETCore.Partneri.Partner.GetNew.SupplierEditCode(CInt(Val(e.Cell.Row.Cells("IDMinicross").Value & ""))) Then
                         Nacist()
                     End If
                 Else
@@ -315,7 +315,7 @@ Partial Public Class ctlSublistProdukty
 
         With e.Layout.Bands(0).Columns("Cizi_Kod")
             .Style = CType(8, ColumnStyle)
-            .ButtonDisplayStyle = ButtonDisplayStyle.OnMouseEnter
+            .ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.OnMouseEnter
             .CellButtonAppearance.ImageHAlign = HAlign.Center
             .CellButtonAppearance.ImageVAlign = VAlign.Middle
             .NullText = TSaver.TranslateObject("UNIVERSAL", "SETNEWSUPPLIERCODE", "(nastavit)")
@@ -530,7 +530,7 @@ Partial Public Class ctlSublistProdukty
                 Nacist()
 
             Case "Karta"
-                Partneri.Partner.GetNew.Open(CInt(Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "")))
+                Core.NETCore.Partneri.Partner.GetNew.Open(CInt(Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "")))
 
             Case "MoveToOtherCard"
                 Dim frm As New frmMoveProduct(Grd.SelectedID)
@@ -580,7 +580,7 @@ Partial Public Class ctlSublistProdukty
 
             Case "EditSupplierCode"
                 If Grd.SelectedID("IDMinicross") > 0 Then
-                    If Partneri.Partner.GetNew.SupplierEditCode(Grd.SelectedID("IDMinicross")) Then
+                    If Core.NETCore.Partneri.Partner.GetNew.SupplierEditCode(Grd.SelectedID("IDMinicross")) Then
                         Nacist()
                     End If
                 Else

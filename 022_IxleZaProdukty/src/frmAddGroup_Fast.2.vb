@@ -218,7 +218,7 @@ Partial Public Class frmAddGroup_Fast
         Try
             ' The brand ID follows each brand change. If the lookup throws, the previous ID
             ' remains.
-            txtTecDocBrandID.Text = TecDoc.GetBrandID(cboZnacka.Text)
+            txtTecDocBrandID.Text = Catalogs.Tecdoc.UI.GetBrandID(cboZnacka.Text)
         Catch
 
         End Try

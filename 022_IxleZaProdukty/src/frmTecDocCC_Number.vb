@@ -38,7 +38,7 @@ Public Class frmTecDocCC_Number
             Me.IxleZaGrid1.LoadData(sSQL, True)
 
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
 
         ' Runs after the Catch too, so Edit and Delete are re-evaluated even when loading fails.

@@ -26,7 +26,7 @@ Public Class frmTecDocCC_NumberAdd
     ''' <summary>
     ''' Errors are handed to ErrorHandler and not rethrown, so the dialog still closes.
     ''' </summary>
-    Public Sub DeleteOnCancelNew()
+    Public Sub DeleteOnCancelNew() Implements Core.NETCore.UserInterface.IEditForm.DeleteOnCancelNew
         Dim comm As New SqlCommand
 
         Try

@@ -25,6 +25,9 @@ Public Class ctlCrossSearchInterfaceParts
     Public Enum crs_TypKarty
         crs_Vlastni = 1
         crs_Vyrobce = 2
+        ' Jmena z karty skupiny (022): rozklad vlastni karty.
+        Produktova = crs_Vlastni
+        Sada = crs_Vlastni
     End Enum
 
     Public Property IDTypCelku() As crs_TypKarty

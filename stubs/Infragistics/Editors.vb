@@ -613,6 +613,20 @@ Namespace Infragistics.Win.UltraWinEditors
                 MyBase.SelectedIndex = If(value >= -1 AndAlso value < MyBase.Items.Count, value, -1)
             End Set
         End Property
+        ''' <summary>Rozbali seznam (022 frmAddGroup_Fast).</summary>
+        Public Shadows Sub DropDown()
+            DroppedDown = True
+        End Sub
+        ''' <summary>Velikost pismen zapisovaneho textu: Upper a Lower prevadeji text pri zmene.</summary>
+        Public Property CharacterCasing As CharacterCasing = CharacterCasing.Normal
+        Protected Overrides Sub OnTextUpdate(e As EventArgs)
+            Dim t As String = If(CharacterCasing = CharacterCasing.Upper, Text.ToUpper, If(CharacterCasing = CharacterCasing.Lower, Text.ToLower, Text))
+            If t <> Text Then
+                Dim p As Integer = SelectionStart
+                Text = t : SelectionStart = p
+            End If
+            MyBase.OnTextUpdate(e)
+        End Sub
     End Class
 
     Public Class UltraCheckEditor

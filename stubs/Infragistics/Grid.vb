@@ -86,6 +86,9 @@ Namespace Infragistics.Win.UltraWinGrid
         OnMouseEnter = 0 : Always : OnCellActivate : OnRowActivate
         Never
     End Enum
+    Public Enum RowLayoutLabelStyle
+        Separate = 0 : WithCellData
+    End Enum
     Public Enum ColumnStyle
         [Default] = 0 : Edit : EditButton : CheckBox : DropDown : DropDownList : DropDownValidate : Button : DropDownCalendar : [Date] : DateTime : Time : [Integer] : [Double] : Currency : URL : Image
         CurrencyNonNegative
@@ -467,6 +470,8 @@ Namespace Infragistics.Win.UltraWinGrid
                 If dv IsNot Nothing Then dv.Sort = ""
             End If
         End Sub
+        ''' <summary>Popisky sloupcu v rozvrzeni radku (022); mrizka ukazuje hlavicky sloupcu.</summary>
+        Public Property RowLayoutLabelStyle As RowLayoutLabelStyle
     End Class
     ''' <summary>The band's sort columns; adding by key sorts the bound rows (grouping shows as the sort).</summary>
     Public Class SortedColumnsCollection
@@ -932,6 +937,8 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Column_.Style
             End Get
         End Property
+        ''' <summary>Styl teto bunky (karta skupiny 022 meni styl bunky cisla dodavatele).</summary>
+        Public Property Style As ColumnStyle
     End Class
 
     Public Class CellsCollection

@@ -119,6 +119,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Property ColumnHeaderAppearance As New Appearance
         Public Property ColumnHeaderBorderStyle As UIElementBorderStyle
         Public Property AllowColumnMoving As Boolean = True
+        Public Property SubItemAppearance As New Appearance
     End Class
 
 End Namespace

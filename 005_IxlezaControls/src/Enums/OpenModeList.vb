@@ -36,5 +36,7 @@ Namespace Enums
         oclAdd = _New
         oclEdit = _Edit
         Editace = _Edit
+        ' Karta skupiny 022 (ctlOEList, frmOE).
+        Create = _New
     End Enum
 End Namespace

@@ -82,6 +82,11 @@ Public Class ExchangeRates
         Nakupni = BuyInvoice
         ' Kurz prodeje odberateli vydejky (052 frmZmenaKurzuVydejka).
         IntenalKurzHds = SellInvoice
+        ' Names 022 uses: orders to suppliers and purchase prices.
+        Order = BuyPriceCalculation
+        Orderes = Order
+        PurchasePrice = BuyPriceCalculation
+        ProNakupniCenik = BuyPriceCalculation
     End Enum
 
     ''' <summary>

@@ -42,4 +42,22 @@ Public Class ctlMeziskupinySpojeni
         Next
     End Sub
 
+    ''' <summary>Karta skupiny uz spojeni nacetla (NacistSkupina).</summary>
+    Public isInitialized As Boolean = False
+
+    ''' <summary>Partneri spojeni se skupinou IDSkupina (SKLAD_MeziskupinySpojeni), jen ke cteni.</summary>
+    Public Sub NacistSkupina(ByVal IDSkupina As Integer)
+        iIDPartner = -1
+        Lst.Items.Clear()
+        Lst.DisplayMember = "Value"
+        Dim cm As New SqlCommand("SELECT K.ID, K.NazevFirmy AS Nazev FROM SKLAD_MeziskupinySpojeni S JOIN SYSTEM_Kontakty K ON K.ID=S.ID_Kontakt WHERE S.ID_Skupina=@ID ORDER BY K.NazevFirmy", NETCore.Database.Connection)
+        cm.Parameters.AddWithValue("@ID", IDSkupina)
+        Dim rd As SqlDataReader = cm.ExecuteReader()
+        While rd.Read()
+            Lst.Items.Add(New KeyValuePair(Of Integer, String)(CInt(rd("ID")), rd("Nazev") & ""), True)
+        End While
+        NETCore.Database.Close(rd, cm)
+        isInitialized = True
+    End Sub
+
 End Class

@@ -115,5 +115,7 @@ Namespace Enums
         Exact = Konci
         Any = Obsahuje
         Includes = Presne
+        ''' <summary>Metodu vybere uzivatel v okne hledani (022 karta skupiny); na zacatku Obsahuje.</summary>
+        Prepinatelna = Obsahuje
     End Enum
 End Namespace

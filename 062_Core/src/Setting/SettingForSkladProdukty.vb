@@ -120,5 +120,12 @@ Public Class SettingForSkladProdukty
             Return Val(Value(200013060)) = 1
         End Get
     End Property
+
+    ''' <summary>Nova skupina (022 frmAddGroup_Fast) musi mit dodavatele, jeho objednaci cislo a kartu produktu (radek 100150).</summary>
+    Public Shared ReadOnly Property VyzadovatObjednaciCislo() As Boolean
+        Get
+            Return Val(Value(100150)) = 1
+        End Get
+    End Property
 End Class
 End Namespace

@@ -66,5 +66,10 @@ Public Class Ciselnik
         End Try
     End Function
 
+
+    ''' <summary>Ciselniky podle typu (a_Ciselnik_Seznam_Ciselniku.ID): merne jednotky 20.</summary>
+    Public Enum enumTypCiselníku
+        MJednotka = 20
+    End Enum
 End Class
 End Namespace

@@ -34,6 +34,11 @@ Public Class PriceLevel
         End Get
     End Property
 
+    ''' <summary>Co ma v hladine prednost: sleva (Rabaty) nebo ulozena cena (GLOBAL_CenoveHladiny.PriceLevelOption).</summary>
+    Public Shared Function PriceLevelOptions(ByVal ID As Integer) As Core.[Shared].NETCore.Ceny.Enums.PriceLevelOption
+        Return CType(CInt(Val(Hodnota("SELECT isnull(PriceLevelOption,0) FROM GLOBAL_CenoveHladiny WHERE ID=@ID", ID) & "")), Core.[Shared].NETCore.Ceny.Enums.PriceLevelOption)
+    End Function
+
 End Class
 
 ''' <summary>Vyber cenove hladiny.</summary>

@@ -16,6 +16,10 @@ Partial Public Class Produkt
         ''' <summary>Sklad dodavatele; nic ho zde nevede, proto 0.</summary>
         Public StavSkladuSupplier As Double
         Public Cena As CatalogItemPrice
+        ''' <summary>Dodavatel produktu a jeho on-line sluzba (SYSTEM_Kontakty.OnlineWSType); OnlineWS: dodavatel ji ma.</summary>
+        Public IDDodavatel As Integer = -1
+        Public OnlineWSType As Partneri.Dodavatel.OnLine.Suppliers
+        Public OnlineWS As Boolean
     End Class
 
     ''' <summary>Produkty skupin (indexovano od 1, jako Collection).</summary>
@@ -47,7 +51,7 @@ Partial Public Class Produkt
         For Each S In Skupiny
             Dim cm As New SqlCommand("SELECT P.ID, isnull(P.Archivace,0), isnull(K.JeDodavatel_Zkratka,''), " &
                                      "isnull((SELECT sum(MJ_FIFO) FROM SKLAD_Karty WHERE ID_Produkt=P.ID AND ID_Sklad=@Sklad),0), " &
-                                     "isnull((SELECT sum(MJ_FIFO) FROM SKLAD_Karty WHERE ID_Produkt=P.ID AND ID_Sklad<>@Sklad),0) " &
+                                     "isnull((SELECT sum(MJ_FIFO) FROM SKLAD_Karty WHERE ID_Produkt=P.ID AND ID_Sklad<>@Sklad),0), isnull(P.ID_Dodavatel,-1), isnull(K.OnlineWSType,0) " &
                                      "FROM SKLAD_Produkty P LEFT JOIN SYSTEM_Kontakty K ON K.ID=P.ID_Dodavatel " &
                                      "WHERE P.ID_Parent=@S AND (@Bez=0 OR isnull(P.Archivace,0)=0) ORDER BY P.ID", Database.Connection)
             cm.Parameters.AddWithValue("@S", CInt(S))
@@ -59,7 +63,8 @@ Partial Public Class Produkt
                     Dim p As New FullListProduct With {.IDProdukt = CInt(rd(0)), .IDSkupina = CInt(S), .Archived = Val(rd(1) & "") <> 0,
                         .ZkratkaDodavateleSystem = rd(2) & "",
                         .StavSkladu = New Warehouse.SkladoveKarty.Karta.Zustatek With {.MJSkladem = Val(rd(3) & ""), .MJDispozice = Val(rd(3) & "")},
-                        .StavSkladuOtherStocks = New Warehouse.SkladoveKarty.Karta.Zustatek With {.MJSkladem = Val(rd(4) & ""), .MJDispozice = Val(rd(4) & "")}}
+                        .StavSkladuOtherStocks = New Warehouse.SkladoveKarty.Karta.Zustatek With {.MJSkladem = Val(rd(4) & ""), .MJDispozice = Val(rd(4) & "")},
+                        .IDDodavatel = CInt(rd(5)), .OnlineWSType = CType(CInt(rd(6)), Partneri.Dodavatel.OnLine.Suppliers), .OnlineWS = CInt(rd(6)) > 0}
                     l.Add(p)
                     IDs.Add(p.IDProdukt)
                 End While

@@ -161,5 +161,8 @@ Public Class Produkt
         End Try
         Return l
     End Function
+
+    ''' <summary>Tabulka karet zbozi a skupin.</summary>
+    Public Const TableName As String = "SKLAD_Produkty"
 End Class
 End Namespace

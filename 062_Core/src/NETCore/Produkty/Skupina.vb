@@ -210,10 +210,13 @@ Public Class Skupina
     End Sub
 
     ''' <summary>Bodova hodnota nakupu skupiny v bonusovem programu (SKLAD_Produkty.BonusovySystem_BodovaHodnotaNakup); bez ni 0.</summary>
-    Public Shared ReadOnly Property BonusovySystem_BodovaHodnotaNakup(ByVal IDSkupina As Integer) As Double
+    Public Shared Property BonusovySystem_BodovaHodnotaNakup(ByVal IDSkupina As Integer) As Double
         Get
             Return Val(Hodnota("BonusovySystem_BodovaHodnotaNakup", IDSkupina) & "")
         End Get
+        Set(ByVal value As Double)
+            Zapsat("BonusovySystem_BodovaHodnotaNakup", IDSkupina, value)
+        End Set
     End Property
 
     ''' <summary>Skupina ma bodovou hodnotu nakupu.</summary>

@@ -16,5 +16,14 @@ Public Class Enums
         ''' <summary>Vysledek dokonceni: prikaz nema sklad (ID_Sklad).</summary>
         Zahajeno_Bez_Vychoziho_Skladu = 3
     End Enum
+
+    ''' <summary>Druh dilu kusovniku (SKLAD_Produkty_Kusovnik.ID_Typ), hodnoty jako DatabaseAdapter.enumKomponentaTyp.</summary>
+    Public Enum PartType
+        Produkt = 1
+        Sluzba = 3
+        ''' <summary>Radky kusovniku (022 ctlKusovnik): prvni skupina radku (zbozi) a druha (sluzby).</summary>
+        StandardPart = Produkt
+        Kusovnik = Sluzba
+    End Enum
 End Class
 End Namespace

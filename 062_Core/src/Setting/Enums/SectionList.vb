@@ -12,5 +12,8 @@ Public Enum SectionList
     Areas = Strediska
     PF_Sklady = 34
     Storages = PF_Sklady
+    ''' <summary>Sazby DPH (karta skupiny a karta sluzby 022).</summary>
+    DPH_Sazby = 150
+    Ciselniky_SazbyDPH = DPH_Sazby
 End Enum
 End Namespace

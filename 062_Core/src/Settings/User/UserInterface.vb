@@ -176,5 +176,12 @@ Public Class ConatactCenter
     Public Shared Function VystrahyJakoZalozka(ByVal IDUzivatel As Integer) As Boolean
         Return UserInterface.Hodnota(SET_VystrahyJakoZalozka, IDUzivatel)
     End Function
+
+    Friend Const SET_NahradyJenSkladem As Integer = 30000150
+
+    ''' <summary>Seznam nahrad (022 ctlReplacing) ukazuje jen nahrady skladem.</summary>
+    Public Shared Function NahradyJenSkladem(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(SET_NahradyJenSkladem, IDUzivatel)
+    End Function
 End Class
 End Namespace

@@ -14,6 +14,8 @@ Public Enum RefferencePriceLevel
     SkupinovaCena = GroupLevel1
     ' Pravidlo referencni ceny skupiny pro polozku vydejky (052 Forms.Vydejky.Add_Polozka_Zbozi), jako prvni uroven.
     SkupinovyPodnikovy = GroupLevel1
+    ' The group card's (022) names of the two reference prices.
+    Level2 = 2
 End Enum
 
 ''' <summary>
@@ -37,11 +39,18 @@ Public Enum TypSlevy
     PODIL_MARZE = _PomerMOCMarze
     SlevaProdej = _Standardni
     SlevaKupni = _PomerMOCMarze
+    ' The group card's (022) names: discounts per product, the weighted margin (company share of the margin).
+    ByProduct = _Standardni
+    WeightedMargin = _PomerMOCMarze
+    PodilFirma = _PomerMOCMarze
 End Enum
 
 Public Enum PriceLevelOption
   PriorityOnDiscount = 0
   PriorityOnStoredPrice = 1
+  ' The group card's (022) names.
+  Rabaty = PriorityOnDiscount
+  ProdejniCeny = PriorityOnStoredPrice
 End Enum
 
 Public Enum UpdatePriceCondition

@@ -67,5 +67,7 @@ Public Enum AttachDocType
     Typy_Sluzeb = 15
     ''' <summary>Prilohy prijateho dokladu (seznam prijatych dokladu 009), jako ostatni doklady.</summary>
     Doklady_Prijate = Dokument
+    ''' <summary>Obrazek kategorie e-shopove struktury (022 SetEshopStructure).</summary>
+    EshopKategorie = 150
 End Enum
 End Namespace

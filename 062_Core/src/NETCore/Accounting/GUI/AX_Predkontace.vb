@@ -12,6 +12,9 @@ Public Class AX_Predkontace
         CisloNazev = 2
         ' Jmeno, ktere uklada navrhar 039 (karta majetku): cislo a nazev.
         Properties = CisloNazev
+        ' Jmena z navrhare karet skupiny a sluzby (022).
+        CUSTOM_ONLY = Standard
+        Compact = Cislo
     End Enum
 
     ''' <summary>Vybrany ucet.</summary>

@@ -134,7 +134,10 @@ Partial Public Class Produktove
     End Sub
 
     ''' <summary>Prodejni cena produktu v hladine a oblasti v mene IDMena (cizi mena do SKLAD_Produkty_Ceny_Cizi).</summary>
-    Public Shared WriteOnly Property ProdejniCena(ByVal IDProdukt As Integer, ByVal IDHladina As Integer, ByVal IDArea As Integer, ByVal IDMena As Integer) As Double
+    Public Shared Property ProdejniCena(ByVal IDProdukt As Integer, ByVal IDHladina As Integer, ByVal IDArea As Integer, ByVal IDMena As Integer) As Double
+        Get
+            Return HodnotaMena(IDProdukt, IDHladina, IDArea, IDMena, "Cena_Prodejni")
+        End Get
         Set(value As Double)
             If CiziMena(IDMena) Then
                 NastavitCizi(IDProdukt, IDHladina, IDArea, IDMena, "Cena_Prodejni", value)
@@ -145,7 +148,10 @@ Partial Public Class Produktove
     End Property
 
     ''' <summary>Rabat v procentech produktu v hladine a oblasti v mene IDMena.</summary>
-    Public Shared WriteOnly Property ProdejniCena_RabatProcenta(ByVal IDProdukt As Integer, ByVal IDHladina As Integer, ByVal IDArea As Integer, ByVal IDMena As Integer) As Double
+    Public Shared Property ProdejniCena_RabatProcenta(ByVal IDProdukt As Integer, ByVal IDHladina As Integer, ByVal IDArea As Integer, ByVal IDMena As Integer) As Double
+        Get
+            Return HodnotaMena(IDProdukt, IDHladina, IDArea, IDMena, "Rabat_Procenta")
+        End Get
         Set(value As Double)
             If CiziMena(IDMena) Then
                 NastavitCizi(IDProdukt, IDHladina, IDArea, IDMena, "Rabat_Procenta", value)

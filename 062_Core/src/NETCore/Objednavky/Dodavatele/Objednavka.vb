@@ -99,7 +99,7 @@ Public Class Objednavka
     ''' (produkt dodavatele se zalozi, neni-li), skladove karty IDKarta (-1 zadna), Mnozstvi kusu za
     ''' cenu z ceniku dodavatele. Vraci ID polozky.
     ''' </summary>
-    Public Shared Function CreateItem(ByVal IDDodavatel As Integer, ByVal IDObjednavka As Integer, ByVal IDSkupina As Integer, ByVal IDKarta As Integer, ByVal Mnozstvi As Double) As Integer
+    Public Shared Function CreateItem(ByVal IDDodavatel As Integer, ByVal IDObjednavka As Integer, ByVal IDSkupina As Integer, ByVal IDKarta As Integer, Optional ByVal Mnozstvi As Double = 1) As Integer
         Dim IDProdukt As Integer = NETCore.Produkty.Produkt.GetID(IDSkupina, IDDodavatel, True)
         Dim Cena As Double = Partneri.Dodavatel.Cenik.Cena(IDSkupina, IDDodavatel)
         Dim cm As New SqlCommand("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, ID_SkladKarta, Produkt_Text, Mnozstvi, Mnozstvi_Dodano, Mnozstvi_Zruseno, Cena_MJ_Cizi, Cena_MJ_PoSleve, Cena_Celkem_PoSleve) " &

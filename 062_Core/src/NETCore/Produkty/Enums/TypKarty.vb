@@ -11,5 +11,8 @@ Public Enum TypKarty
     Zbozi = Produkt
     ''' <summary>Ostatni (nezbozove) karty ve strukture skladu.</summary>
     OstatniKarty = 2
+    ''' <summary>Karta skupiny (022 Karta_Skupiny) a karta sluzby (022 Karta_Sluzba).</summary>
+    Skupina = Produkt
+    Sluzba = 2
 End Enum
 End Namespace
