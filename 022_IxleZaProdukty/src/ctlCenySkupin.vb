@@ -181,7 +181,7 @@ Public Class ctlCenySkupin
                                 "					LEFT JOIN " &
                                 "					(" &
                                 "					SELECT	" & IIf(UsingCurrency,
-                                                                "ID_Mena",
+                                                                "ID_Mena,",
                                                                 "") & " " &
                                         "							Rabat_Procenta, " &
                                         "							Rabat_Castka, " &
@@ -219,7 +219,7 @@ Public Class ctlCenySkupin
                                 "FROM			GLOBAL_Cenovehladiny  " &
                                 "               LEFT JOIN " &
                                 "				(" &
-                                "				SELECT	" & IIf(UsingCurrency, "ID_Mena", "") & " " &
+                                "				SELECT	" & IIf(UsingCurrency, "ID_Mena,", "") & " " &
                                 "						Rabat_Procenta, " &
                                 "						Rabat_Castka, " &
                                 "						Cena_Prodejni, " &

@@ -123,7 +123,7 @@ Partial Public Class Skupina
     Public Shared Function ZmenitNazev(ByVal IDSkupina As Integer) As Integer
         Dim f As New Form With {.Text = "Název karty", .StartPosition = FormStartPosition.CenterParent, .ClientSize = New Drawing.Size(420, 360)}
         Dim c As New Nazvy.ctlNazvy With {.Dock = DockStyle.Fill}
-        Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Dock = DockStyle.Bottom}
+        Dim ok As New Button With {.Name = "BtnOK", .Text = "OK", .DialogResult = DialogResult.OK, .Dock = DockStyle.Bottom}
         f.Controls.Add(c) : f.Controls.Add(ok) : f.AcceptButton = ok
         c.Nacist("")
         Try

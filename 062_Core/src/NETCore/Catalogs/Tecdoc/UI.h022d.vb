@@ -31,7 +31,7 @@ Partial Public Class UI
         End Try
         Dim f As New Form With {.Text = "TecDoc", .StartPosition = FormStartPosition.CenterParent, .ClientSize = New Drawing.Size(360, 360)}
         Dim Grd As New Infragistics.Win.UltraWinGrid.UltraGrid With {.Dock = DockStyle.Fill, .DataSource = dt}
-        Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Dock = DockStyle.Bottom}
+        Dim ok As New Button With {.Name = "BtnOK", .Text = "OK", .DialogResult = DialogResult.OK, .Dock = DockStyle.Bottom}
         f.Controls.Add(Grd) : f.Controls.Add(ok) : f.AcceptButton = ok
         For Each r In Grd.Rows
             If CInt(Val(r.Cells("ID").Value & "")) = IDBrand Then Grd.ActiveRow = r

@@ -8,8 +8,8 @@ Namespace NETCore.Produkty.Nazvy
 Public Class ctlNazvy
     Inherits System.Windows.Forms.UserControl
 
-    Public WithEvents txtFind As New System.Windows.Forms.TextBox With {.Dock = DockStyle.Top}
-    Public WithEvents Grd As New Infragistics.Win.UltraWinGrid.UltraGrid With {.Dock = DockStyle.Fill}
+    Public WithEvents txtFind As New System.Windows.Forms.TextBox With {.Name = "txtFind", .Dock = DockStyle.Top}
+    Public WithEvents Grd As New Infragistics.Win.UltraWinGrid.UltraGrid With {.Name = "Grd", .Dock = DockStyle.Fill}
 
     Public Sub New()
         Controls.Add(Grd)
