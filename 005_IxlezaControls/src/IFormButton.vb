@@ -116,6 +116,9 @@ Public Class IFormButton
         QatarWhite = Silver
         QatarGreen = SeaGrass
         QatarRed = Blue
+        ' Jmena z designeru 022.
+        Vertical = Silver
+        Office2010Blue = Blue
     End Enum
 
     Public Enum ButtonState

@@ -941,6 +941,8 @@ Public Class IFormMainBar
         This_Year = ThisYear
         CurrentWeekDays = ThisWeek
         MonthStart = CurrentMonth
+        LastSevenDays = LastWeek
+        NextDays = LastDay
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

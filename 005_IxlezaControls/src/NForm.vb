@@ -14,6 +14,8 @@ Public Class NForm
         HandleControl = _none
         ' Rezervace dodavatele (008): Enter prejde na dalsi prvek.
         MoveNext = _NextTabControl
+        ' Jmeno z designeru 022 (frmPropertyEditor): Enter potvrdi dialog.
+        SendClick = _ConfirmDialog
     End Enum
 
 #Region "Local Variables"

@@ -98,4 +98,6 @@ Public Enum SearchOptions
     Off = StartWith
     ' Pohledavka mimo system (052): hledani podle ID dokladu, presne.
     ID = Exact
+    ''' <summary>Karta skupiny (022): bez hledani, jako StartWith.</summary>
+    NoSearch = StartWith
 End Enum

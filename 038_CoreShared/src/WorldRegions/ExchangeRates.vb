@@ -90,6 +90,11 @@ Public Class ExchangeRates
         KurzNaNakup = BuyInvoice
         ' Objednavky odberatelu (053 zmena kurzu): kurz prodeje.
         Objednavky = SellInvoice
+        ' Names 022 uses: orders to suppliers and purchase prices.
+        Order = BuyPriceCalculation
+        Orderes = Order
+        PurchasePrice = BuyPriceCalculation
+        ProNakupniCenik = BuyPriceCalculation
     End Enum
 
     ''' <summary>

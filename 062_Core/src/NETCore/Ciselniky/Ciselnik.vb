@@ -71,5 +71,10 @@ Public Class Ciselnik
         Meny = Enums.CiselnicekList.TypyMeny
     End Enum
 
+
+    ''' <summary>Ciselniky podle typu (a_Ciselnik_Seznam_Ciselniku.ID): merne jednotky 20.</summary>
+    Public Enum enumTypCiselníku
+        MJednotka = 20
+    End Enum
 End Class
 End Namespace

@@ -18,6 +18,8 @@ Public Enum RefferencePriceLevel
     RC1 = 1
     RC2 = 2
     VelkoobchodBezDPH = 1
+    ' The group card's (022) names of the two reference prices.
+    Level2 = 2
 End Enum
 
 ''' <summary>
@@ -41,11 +43,18 @@ Public Enum TypSlevy
     PODIL_MARZE = _PomerMOCMarze
     SlevaProdej = _Standardni
     SlevaKupni = _PomerMOCMarze
+    ' The group card's (022) names: discounts per product, the weighted margin (company share of the margin).
+    ByProduct = _Standardni
+    WeightedMargin = _PomerMOCMarze
+    PodilFirma = _PomerMOCMarze
 End Enum
 
 Public Enum PriceLevelOption
   PriorityOnDiscount = 0
   PriorityOnStoredPrice = 1
+  ' The group card's (022) names.
+  Rabaty = PriorityOnDiscount
+  ProdejniCeny = PriorityOnStoredPrice
 End Enum
 
 Public Enum UpdatePriceCondition

@@ -76,5 +76,7 @@ Public Enum AttachDocType
     IssuedInvoice = Dokument
     _Default = Dokument
     _Neurceno = Undefined
+    ''' <summary>Obrazek kategorie e-shopove struktury (022 SetEshopStructure).</summary>
+    EshopKategorie = 150
 End Enum
 End Namespace
