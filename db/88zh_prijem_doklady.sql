@@ -12,7 +12,7 @@ GO
 ALTER TABLE DOKLADY_ObchodniPripady ADD Cislo nvarchar(50) NULL
 GO
 
-ALTER TABLE SKLAD_Produkty ADD ID_RCRule2 int NULL, Cena_RC1 float NULL, Cena_RC2 float NULL, Stitek_Tisk1ks int NULL
+ALTER TABLE SKLAD_Produkty ADD Stitek_Tisk1ks int NULL
 GO
 
 CREATE TABLE DOKLADY_Prejimka_BarCodeDetails (
