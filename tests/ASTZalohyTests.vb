@@ -113,4 +113,39 @@ Public Class ASTZalohyTests
         End Using
     End Sub
 
+
+    <Fact>
+    Public Sub SKLAD_ZALOHY_CardLineOpensItsDocumentInTheReceivingPart()
+        ' The receipt line's document is a received invoice; 009's editor, handed to Core as MapClasses does, opens it.
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.NETCore.Doklady.Prijate.Doklad.SetNew(IxleZa.Prijem.PCLDoklady.GetNew)
+        Dim IDKontakt = CInt(Value("SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy=N'Pivovar Zálohy'"))
+        Dim IDFaktura = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, IDKontakt, IDKontakt, 1, "FA-AST-1", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        Value("UPDATE DOKLADY SET Poznamka=N'Přepravky AST' WHERE ID=@ID", IDFaktura)
+        Value("UPDATE DOKLADY_Polozky SET ID_Doklad=" & IDFaktura & " WHERE ID_ASTKarta=@ID AND Mnozstvi_Prijem=10", IDKarta)
+        Using F = Open()
+            Dim Grid = Find(Of UltraGrid)(F, "Grd")
+            Grid.Selected.Rows.Clear()
+            Row(Grid).Selected = True
+            Dim Seznam = Find(Of IxleZa.ASTZalohy.ASTZalohy)(F, "AstZalohy1")
+            GetType(IxleZa.ASTZalohy.ASTZalohy).GetMethod("Edit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Seznam, Nothing)
+            Application.DoEvents()
+            Using Karta = Application.OpenForms.OfType(Of ASTZaloha).Single()
+                Dim Polozky = Find(Of ASTZalohy_Polozky)(Karta, "AstZalohy_Polozky1")
+                Dim Lines = Find(Of UltraGrid)(Polozky, "Grd")
+                Lines.Selected.Rows.Clear()
+                Lines.Rows.Cast(Of UltraGridRow).Single(Function(r) r.Cells("Cislo_Dokladu").Value.ToString = "FA-AST-1").Selected = True
+                Dim Editor As Form = Nothing, Poznamka As String = Nothing
+                Dim Texty = Dialogy(Sub() Nastroj(Polozky, "Edit"),
+                                    Sub(Dlg)
+                                        Editor = Dlg
+                                        If TypeOf Dlg IsNot IxleZa.Prijem.Doklad Then Dlg.Close() : Return
+                                        Poznamka = Find(Of Ixleza.Controls.ITextEditor)(Dlg, "TxtPoznamka").Text
+                                        Klik(Find(Of Control)(Dlg, "BtnStorno"))
+                                    End Sub)
+                Assert.True(TypeOf Editor Is IxleZa.Prijem.Doklad, String.Join(" | ", Texty))
+                Assert.Equal("Přepravky AST", Poznamka)
+            End Using
+        End Using
+    End Sub
 End Class

@@ -6,17 +6,28 @@ Namespace NETCore.Doklady
 Public Class UniversalController
 
     ''' <summary>
-    ''' Otevre doklad v okne casti, ktera vede jeho typ (DOKLADY.ID_TypDokladu). Casti s okny
-    ''' dokladu (prijem, vydej ...) zatim nemaji v Core rozhrani, pres ktere by doklad prevzaly;
-    ''' dokud je nemaji, uzivatel se dozvi, ktery typ dokladu otevrit nelze.
+    ''' Otevre doklad v okne casti, ktera vede jeho typ (DOKLADY.ID_TypDokladu): prijate doklady
+    ''' rozhranim prijmu (Prijate.Doklad), vydane rozhranim vydeje (Vydane.Doklad), ktera program
+    ''' pri startu preda. Jiny typ, nebo chybi-li rozhrani, uzivatel se dozvi, ktery typ otevrit nelze.
     ''' </summary>
     Public Shared Sub Open(ByVal ID As Integer)
-        Dim Cmd As New SqlCommand("SELECT T.Nazev FROM DOKLADY D LEFT JOIN DOKLADY_CIS_Typy T ON D.ID_TypDokladu=T.ID WHERE D.ID=@ID", Database.Connection)
-        Cmd.Parameters.AddWithValue("@ID", ID)
-        Dim Typ As Object = Cmd.ExecuteScalar
-        Database.Close(Cmd)
-        If Typ Is Nothing Then Exit Sub
-        Ixleza.Controls.UI.MsgboxTranslated("Doklad typu '" & Typ & "' nelze otevřít: část programu, která jej vede, není k dispozici.", MsgBoxStyle.Exclamation, Nothing, "")
+        Dim Cmd As New SqlCommand("SELECT D.ID_TypDokladu, T.Nazev FROM DOKLADY D LEFT JOIN DOKLADY_CIS_Typy T ON D.ID_TypDokladu=T.ID WHERE D.ID=@ID", Database.Connection)
+        Dim Tabulka As New DataTable
+        Try
+            Cmd.Parameters.AddWithValue("@ID", ID)
+            Tabulka.Load(Cmd.ExecuteReader)
+        Finally
+            Database.Close(Cmd)
+        End Try
+        If Tabulka.Rows.Count = 0 Then Exit Sub
+        Dim IDTyp As Integer = CInt(Val(Tabulka.Rows(0)(0) & ""))
+        If IDTyp = Vydane.Enums.Typy.Prijate AndAlso Prijate.Doklad.GetNew IsNot Nothing Then
+            Prijate.Doklad.GetNew.Open(ID)
+        ElseIf IDTyp = Vydane.Enums.Typy.Vydane AndAlso Vydane.Doklad.GetNew IsNot Nothing Then
+            Vydane.Doklad.GetNew.Open(ID)
+        Else
+            Ixleza.Controls.UI.MsgboxTranslated("Doklad typu '" & Tabulka.Rows(0)(1) & "' nelze otevřít: část programu, která jej vede, není k dispozici.", MsgBoxStyle.Exclamation, Nothing, "")
+        End If
     End Sub
 
     ''' <summary>Stav uhrady dokladu (DOKLADY.Je_Uhrazeno).</summary>
