@@ -66,10 +66,10 @@ Partial Public Class frmOdeslatObjednavky
             Me.iAP_Play.Dispose()
             Me.iAP_Warning.Dispose()
 
-            ' The supplier client is only closed when one was created and is not already closed,
-            ' so a form that never connected, or whose connection was already closed, skips this
-            ' call.
-            If ExClass IsNot Nothing AndAlso ExClass.State <> System.ServiceModel.CommunicationState.Closed Then
+            ' The supplier client is only closed when it is open, so a form that never connected
+            ' (a supplier without the service's address), or whose connection was already closed,
+            ' skips this call.
+            If ExClass IsNot Nothing AndAlso ExClass.State = System.ServiceModel.CommunicationState.Opened Then
                 ExClass.Close()
             End If
 

@@ -4,9 +4,15 @@
 '   ucty.txt          its customers, one a line: fiks;nr_kontrahenta_motonet
 '   faktury\N.txt     the invoice numbered N: first line date (yyyy-MM-dd)|total, then one line an
 '                     item: prefix|index|motonet number|quantity|price|name
+'   dodaci\N.txt      the delivery note (LZ) N: first line date|number, then one line an item:
+'                     prefix|index|-|price|-|quantity (a price "*" is a line not billed)
+'   korekty\N.txt     the credit note (FKZ) N: first line date|number|total, then one line an item:
+'                     prefix|index|quantity|price
 ' ZwrocNumeryFaktur (fiks, customer, date): "N|total" for each invoice of that day;
-' ZwrocPozycjeFaktury (fiks, customer, N): the invoice's item lines. A wrong fiks or customer gets a
-' SOAP fault. The address is the supplier's service setting (webServiceAdress) on this machine.
+' ZwrocPozycjeFaktury (fiks, customer, N): the invoice's item lines; ZwrocNumeryLZ: "N|number" for
+' each delivery note of the day, ZwrocPozycjeLZ its item lines; ZwrocNumeryFKZ:
+' "N|number|date|customer|total" for each credit note of the day, ZwrocPozycjeFKZ its item lines.
+' A wrong fiks or customer gets a SOAP fault. The address is the supplier's service setting (webServiceAdress) on this machine.
 ' Start: mono MotoprofilWS.exe [port] [folder] (8094); or Server.Start(port, folder) in the same process.
 Imports System.Net
 
@@ -69,14 +75,16 @@ Public Class Server
         Dim p = Function(n As String) CStr(Pozadavek.Element(Ns + n))
         Dim ucty = IO.Path.Combine(iSlozka, "ucty.txt")
         If Not IO.File.Exists(ucty) OrElse Not IO.File.ReadAllLines(ucty).Contains(p("fiks") & ";" & p("nr_kontrahenta_motonet")) Then Throw New UnauthorizedAccessException("Neplatné přihlášení.")
-        Dim faktury = IO.Path.Combine(iSlozka, "faktury")
-        Dim soubory = If(IO.Directory.Exists(faktury), IO.Directory.GetFiles(faktury, "*.txt").OrderBy(Function(x) x).ToArray, New String() {})
-        Select Case Pozadavek.Name.LocalName
-            Case "ZwrocNumeryFaktur"
+        Dim Druh = Pozadavek.Name.LocalName
+        Dim slozka = IO.Path.Combine(iSlozka, If(Druh.EndsWith("LZ"), "dodaci", If(Druh.EndsWith("FKZ"), "korekty", "faktury")))
+        Dim soubory = If(IO.Directory.Exists(slozka), IO.Directory.GetFiles(slozka, "*.txt").OrderBy(Function(x) x).ToArray, New String() {})
+        Select Case Druh
+            Case "ZwrocNumeryFaktur", "ZwrocNumeryLZ", "ZwrocNumeryFKZ"
                 Dim den = CDate(p("data")).ToString("yyyy-MM-dd")
-                Return From f In soubory Let h = IO.File.ReadLines(f).First.Split("|"c) Where h(0) = den Select IO.Path.GetFileNameWithoutExtension(f) & "|" & h(1)
-            Case "ZwrocPozycjeFaktury"
-                Dim f = IO.Path.Combine(faktury, IO.Path.GetFileName(p("numer_ksiegowy")) & ".txt")
+                Return From f In soubory Let h = IO.File.ReadLines(f).First.Split("|"c) Where h(0) = den
+                       Select IO.Path.GetFileNameWithoutExtension(f) & "|" & If(Druh = "ZwrocNumeryFKZ", String.Join("|", h(1), h(0), p("nr_kontrahenta_motonet"), h(2)), h(1))
+            Case "ZwrocPozycjeFaktury", "ZwrocPozycjeLZ", "ZwrocPozycjeFKZ"
+                Dim f = IO.Path.Combine(slozka, IO.Path.GetFileName(If(p("numer_ksiegowy"), p("id_dokumentu"))) & ".txt")
                 Return If(IO.File.Exists(f), IO.File.ReadAllLines(f).Skip(1).Where(Function(s) s.Length > 0), Enumerable.Empty(Of String))
         End Select
         Throw New NotSupportedException(Pozadavek.Name.LocalName)
