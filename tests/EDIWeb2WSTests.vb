@@ -4,8 +4,9 @@ Imports Core.Login.Enums
 
 ''' <summary>
 ''' 023 against the program's own exchange service Web2WS (stubs/Web2WS; the supplier's WEB2_URL points
-''' at it, the binding is the endpoint of the program's configuration): the supplier order sent
-''' through the service. Each test fills the stand-in's store.
+''' at it, the binding is the endpoint of the program's configuration): the full EDI transfer (order,
+''' delivery note at the supplier, received on stock) and the supplier order sent through the service.
+''' Each test fills the stand-in's store.
 ''' </summary>
 <Collection("Start")>
 Public Class EDIWeb2WSTests
@@ -54,7 +55,81 @@ Public Class EDIWeb2WSTests
         Ixleza.Controls.TSaver.ActiveLanguage = Language
     End Sub
 
+    ''' <summary>The received document of the supplier with that number: its items' product (-1 none) and quantity.</summary>
+    Private Function Items(Cislo As String) As List(Of Tuple(Of Integer, Double))
+        Dim l As New List(Of Tuple(Of Integer, Double))
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("SELECT isnull(p.ID_Produkt,-1), p.Mnozstvi_Prijem FROM DOKLADY_Polozky p JOIN DOKLADY d ON d.ID=p.ID_Doklad WHERE d.ID_Kontakt=@ID AND d.Cislo_Dokladu LIKE @Cislo ORDER BY p.ID", cn)
+            cm.Parameters.AddWithValue("@ID", Supplier)
+            cm.Parameters.AddWithValue("@Cislo", Cislo)
+            Using r = cm.ExecuteReader
+                While r.Read
+                    l.Add(Tuple.Create(CInt(r(0)), CDbl(r(1))))
+                End While
+            End Using
+        End Using
+        Return l
+    End Function
+
 #Region "Web2WS"
+    ' Under Mono a WCF call made on a thread whose synchronization context is the windows' one may
+    ' wait for its own reply until the timeout (the reply is posted to the waiting thread); the
+    ' screens that call their service on the window's thread are therefore driven without it.
+
+    ''' <summary>
+    ''' The full EDI transfer as Core's EDIOnline runs it (PCL.FullEDITransport): its dialog orders
+    ''' the products at the supplier's service, has the order made a delivery note there, downloads it
+    ''' and receives it on stock. Returns whether the dialog closed with OK, and its log when not.
+    ''' </summary>
+    Private Function FullTransfer(Qty As Double) As Tuple(Of Boolean, String)
+        Dim Log As String = ""
+        Using Tick As New Timer With {.Interval = 200}
+            ' A run that ends in a warning or error leaves the dialog open with its buttons.
+            AddHandler Tick.Tick, Sub()
+                                      Dim F = Application.OpenForms.OfType(Of IxleZa.EDI.EDIFullTransfer).FirstOrDefault
+                                      If F Is Nothing OrElse Not Find(Of Control)(F, "pnOptions").Visible Then Return
+                                      Log = Find(Of Control)(F, "lblText").Text
+                                      F.Close()
+                                  End Sub
+            Tick.Start()
+            Core.NETCore.EDI.EDIOnline.SetNew(IxleZa.EDI.PCL.GetInterface)
+            Dim Saved = Threading.SynchronizationContext.Current
+            WindowsFormsSynchronizationContext.AutoInstall = False
+            Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+            Try
+                Dim Ok = Core.NETCore.EDI.EDIOnline.GetInterface.FullEDITransport(New List(Of Core.NETCore.EDI.FullEDIProduct) From {New Core.NETCore.EDI.FullEDIProduct With {.IDSkupina = Product, .Qty = Qty}}, Supplier)
+                Return Tuple.Create(Ok, Log)
+            Finally
+                WindowsFormsSynchronizationContext.AutoInstall = True
+                Threading.SynchronizationContext.SetSynchronizationContext(Saved)
+            End Try
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' EDIFullTransfer: 3 pcs of our product go to the supplier, whose stock (5) drops to 2; its
+    ''' delivery note comes back as a received delivery note of our product, taken on stock and locked.
+    ''' </summary>
+    <Fact>
+    Public Sub FullTransfer_OrdersAtTheSupplierAndReceivesItsDeliveryNoteOnStock()
+        File.WriteAllText(Path.Combine(Store, "sklad.txt"), Code & ";BOSCH;5;80;Filtr")
+        Dim R = FullTransfer(3)
+        Assert.True(R.Item1, R.Item2)
+        Assert.Equal({Tuple.Create(Product, 3.0)}, Items("DL%"))
+        Assert.Equal(Code & ";BOSCH;2;80;Filtr", File.ReadAllText(Path.Combine(Store, "sklad.txt")).Trim)
+        Assert.Equal(1, CInt(Value("SELECT isnull(Uzamceno,0) FROM DOKLADY WHERE ID_Kontakt=@ID", Supplier)))
+    End Sub
+
+    ''' <summary>A product the supplier does not have makes no order there and no document here; the dialog says so.</summary>
+    <Fact>
+    Public Sub FullTransfer_ProductNotAtTheSupplierMakesNoDocument()
+        File.WriteAllText(Path.Combine(Store, "sklad.txt"), Code & ";BOSCH;0;80;Filtr")
+        Dim R = FullTransfer(3)
+        Assert.False(R.Item1)
+        Assert.Contains("nebyla vytvořena žádná objednávka", R.Item2)
+        Assert.Empty(Items("%"))
+    End Sub
+
     ''' <summary>
     ''' OBJED_DODAV's EDI send for a supplier on the Web2WS service (EDI type 1), opened as 053's order
     ''' editor does (EDIOnline.OnlineExportOrder): the items are checked, the order goes to the service
