@@ -5,8 +5,9 @@ Imports Core.Login.Enums
 ''' <summary>
 ''' 023 against the program's own exchange service Web2WS (stubs/Web2WS; the supplier's WEB2_URL points
 ''' at it, the binding is the endpoint of the program's configuration): the full EDI transfer (order,
-''' delivery note at the supplier, received on stock) and the supplier order sent through the service.
-''' Each test fills the stand-in's store.
+''' delivery note at the supplier, received on stock) and the supplier order sent through the service;
+''' and the MotoProfil delivery-note import (ImportPrijDodListyMP) through the endpoint WSMotoKlientSoap
+''' of the program's configuration, pointed at stubs/MotoprofilWS. Each test fills the stand-in's store.
 ''' </summary>
 <Collection("Start")>
 Public Class EDIWeb2WSTests
@@ -19,8 +20,10 @@ Public Class EDIWeb2WSTests
     ''' <summary>Our product's code, made for the test.</summary>
     Private ReadOnly Code As String = "W2W-" & Guid.NewGuid.ToString("N").Substring(0, 8)
 
-    ''' <summary>The service's port follows the run's database port, so runs in several checkouts do not share one.</summary>
-    Private Shared ReadOnly Port As Integer = 24000 + CInt(If(Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT"), "14330")) Mod 1000
+    ''' <summary>The services' ports follow the run's database port, so runs in several checkouts do not share one.</summary>
+    Private Shared Function Port(Optional n As Integer = 0) As Integer
+        Return 24000 + (CInt(If(Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT"), "14330")) Mod 1000) * 2 + n
+    End Function
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
@@ -36,7 +39,13 @@ Public Class EDIWeb2WSTests
         File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak1;heslo1")
     End Sub
 
+    Private Context As Threading.SynchronizationContext, ContextSaved As Boolean
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        If ContextSaved Then
+            WindowsFormsSynchronizationContext.AutoInstall = True
+            Threading.SynchronizationContext.SetSynchronizationContext(Context)
+        End If
         For Each F In Application.OpenForms.OfType(Of Ixleza.Controls.IForm).ToList
             F.Dispose()
         Next
@@ -160,6 +169,67 @@ Public Class EDIWeb2WSTests
         Assert.Equal("MP-100;;6;50;Filtr", File.ReadAllText(Path.Combine(Store, "sklad.txt")).Trim)
         Assert.True(File.Exists(Path.Combine(Store, "objednavky", "zak1", "1.xml")))
         Assert.Equal(1, CInt(Value("SELECT Je_Odeslano FROM OBJEDNAVKY WHERE ID=@ID", Order)))
+    End Sub
+#End Region
+
+#Region "MotoProfil"
+    ''' <summary>
+    ''' Points the program's endpoint WSMotoKlientSoap (its configuration file) at the MotoProfil
+    ''' stand-in of this run, started on its port with this test's store and the supplier's login to it.
+    ''' </summary>
+    Private Function Motoprofil() As Action(Of Integer)
+        ' The screen makes its client and calls the service on the window's thread (see Web2WS above).
+        Context = Threading.SynchronizationContext.Current
+        ContextSaved = True
+        WindowsFormsSynchronizationContext.AutoInstall = False
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+        MotoprofilWS.Server.Start(Port(1), Store)
+        Dim Map As New Configuration.ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
+        Dim Config = Configuration.ConfigurationManager.OpenMappedExeConfiguration(Map, Configuration.ConfigurationUserLevel.None)
+        Dim Client = CType(Config.GetSection("system.serviceModel/client"), ServiceModel.Configuration.ClientSection)
+        Dim Endpoint = Client.Endpoints.Cast(Of ServiceModel.Configuration.ChannelEndpointElement).Single(Function(x) x.Name = "WSMotoKlientSoap")
+        If Endpoint.Address.Port <> Port(1) Then
+            Endpoint.Address = New Uri("http://127.0.0.1:" & Port(1) & "/")
+            Config.Save()
+            Configuration.ConfigurationManager.RefreshSection("system.serviceModel/client")
+        End If
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "FIKS1;K77")
+        Return Sub(IDStredisko) Value("INSERT INTO SYSTEM_Kontakty_EDISettings (IDPartner, IDStredisko, OnlineWSConfiguration) VALUES (@ID, " & IDStredisko & ", N'<Configuration fiks=""FIKS1"" nr_kontrahenta_motonet=""K77""/>')", Supplier)
+    End Function
+
+    ''' <summary>
+    ''' ImportPrijDodListyMP: the service's delivery note of today becomes a received delivery note of
+    ''' our product (its code in the minicross); its line priced "*" is left out.
+    ''' </summary>
+    <Fact>
+    Public Sub Motoprofil_DeliveryNotesOfTheServiceAreImported()
+        Dim Conf = Motoprofil()
+        Directory.CreateDirectory(Path.Combine(Store, "dodaci"))
+        File.WriteAllLines(Path.Combine(Store, "dodaci", "31.txt"), {Date.Today.ToString("yyyy-MM-dd") & "|MPDL-1", "|MP-100|ks|80|23|3", "|MP-999|ks|*|23|1"})
+        ' A message box the screen shows (a failed fetch) is closed and its text fails the test.
+        Dim Messages As New List(Of String)
+        Using Tick As New Timer With {.Interval = 100}, F As New IxleZa.EDI.ImportPrijDodListyMP(Supplier)
+            AddHandler Tick.Tick, Sub()
+                                      Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso x IsNot F)
+                                      If Dlg Is Nothing Then Return
+                                      Dim Text = Dlg.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                      Messages.Add(If(Text Is Nothing, Dlg.Text, CStr(Text.GetValue(Dlg))))
+                                      Dlg.Close()
+                                  End Sub
+            Tick.Start()
+            F.Show()
+            Application.DoEvents()
+            Dim Centre = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboStredisko")
+            Centre.SelectedIndex = 0
+            Conf(CInt(Centre.Value))
+            Find(Of Ixleza.Controls.IStandardButton)(F, "btnGetEdiOnline").PerformClick()
+            Dim Grid = Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(F, "grd")
+            Assert.Equal(1, Grid.Rows.Count)
+            Grid.Rows(0).Cells("Selected").Value = True
+            Find(Of Ixleza.Controls.IStandardButton)(F, "btn_ImportStart").PerformClick()
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal({Tuple.Create(Product, 3.0)}, Items("MPDL-1"))
     End Sub
 #End Region
 
