@@ -1,0 +1,236 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+
+''' <summary>
+''' 023 against the program's own exchange service Web2WS (stubs/Web2WS; the supplier's WEB2_URL points
+''' at it, the binding is the endpoint of the program's configuration): the full EDI transfer (order,
+''' delivery note at the supplier, received on stock) and the supplier order sent through the service;
+''' and the MotoProfil delivery-note import (ImportPrijDodListyMP) through the endpoint WSMotoKlientSoap
+''' of the program's configuration, pointed at stubs/MotoprofilWS. Each test fills the stand-in's store.
+''' </summary>
+<Collection("Start")>
+Public Class EDIWeb2WSTests
+    Implements IDisposable
+
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+    Private ReadOnly Store As String = Path.Combine(Path.GetTempPath, "web2ws_" & Guid.NewGuid.ToString("N"))
+    Private ReadOnly Supplier As Integer
+    Private ReadOnly Product As Integer
+    ''' <summary>Our product's code, made for the test.</summary>
+    Private ReadOnly Code As String = "W2W-" & Guid.NewGuid.ToString("N").Substring(0, 8)
+
+    ''' <summary>The services' ports follow the run's database port, so runs in several checkouts do not share one.</summary>
+    Private Shared Function Port(Optional n As Integer = 0) As Integer
+        Return 24000 + (CInt(If(Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT"), "14330")) Mod 1000) * 2 + n
+    End Function
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        Directory.CreateDirectory(Store)
+        Web2WS.Server.Start(Port, Store)
+        Supplier = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, JeDodavatel_Zkratka, WEB2_URL, WEB2_Login, WEB2_Pass) VALUES (N'WEB2WS dodavatel', 0, N'W2W', N'http://127.0.0.1:" & Port & "', N'zak1', N'heslo1'); SELECT SCOPE_IDENTITY()"))
+        ' Our product of the brand BOSCH; the supplier's code MP-100 is it too (minicross).
+        Product = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, TecDoc_BrandName) VALUES (1, N'" & Code & "', N'BOSCH'); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SYSTEM_Kontakty_Cross (ID_Kontakt, ID_Produkt, Cizi_Kod) VALUES (@ID, " & Product & ", N'MP-100')", Supplier)
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak1;heslo1")
+    End Sub
+
+    Private Context As Threading.SynchronizationContext, ContextSaved As Boolean
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If ContextSaved Then
+            WindowsFormsSynchronizationContext.AutoInstall = True
+            Threading.SynchronizationContext.SetSynchronizationContext(Context)
+        End If
+        For Each F In Application.OpenForms.OfType(Of Ixleza.Controls.IForm).ToList
+            F.Dispose()
+        Next
+        Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka IN (SELECT ID FROM OBJEDNAVKY WHERE ID_Kontakt=@ID)", Supplier)
+        Value("DELETE FROM OBJEDNAVKY WHERE ID_Kontakt=@ID", Supplier)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka IN (SELECT ID FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID)", Supplier)
+        Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", Supplier)
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt=@ID", Product)
+        Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID)", Supplier)
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", Supplier)
+        Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt=@ID", Supplier)
+        Value("DELETE FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID", Supplier)
+        Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Supplier)
+        Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID", Product)
+        Directory.Delete(Store, True)
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
+    End Sub
+
+    ''' <summary>The received document of the supplier with that number: its items' product (-1 none) and quantity.</summary>
+    Private Function Items(Cislo As String) As List(Of Tuple(Of Integer, Double))
+        Dim l As New List(Of Tuple(Of Integer, Double))
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("SELECT isnull(p.ID_Produkt,-1), p.Mnozstvi_Prijem FROM DOKLADY_Polozky p JOIN DOKLADY d ON d.ID=p.ID_Doklad WHERE d.ID_Kontakt=@ID AND d.Cislo_Dokladu LIKE @Cislo ORDER BY p.ID", cn)
+            cm.Parameters.AddWithValue("@ID", Supplier)
+            cm.Parameters.AddWithValue("@Cislo", Cislo)
+            Using r = cm.ExecuteReader
+                While r.Read
+                    l.Add(Tuple.Create(CInt(r(0)), CDbl(r(1))))
+                End While
+            End Using
+        End Using
+        Return l
+    End Function
+
+#Region "Web2WS"
+    ' Under Mono a WCF call made on a thread whose synchronization context is the windows' one may
+    ' wait for its own reply until the timeout (the reply is posted to the waiting thread); the
+    ' screens that call their service on the window's thread are therefore driven without it.
+
+    ''' <summary>
+    ''' The full EDI transfer as Core's EDIOnline runs it (PCL.FullEDITransport): its dialog orders
+    ''' the products at the supplier's service, has the order made a delivery note there, downloads it
+    ''' and receives it on stock. Returns whether the dialog closed with OK, and its log when not.
+    ''' </summary>
+    Private Function FullTransfer(Qty As Double) As Tuple(Of Boolean, String)
+        Dim Log As String = ""
+        Using Tick As New Timer With {.Interval = 200}
+            ' A run that ends in a warning or error leaves the dialog open with its buttons.
+            AddHandler Tick.Tick, Sub()
+                                      Dim F = Application.OpenForms.OfType(Of IxleZa.EDI.EDIFullTransfer).FirstOrDefault
+                                      If F Is Nothing OrElse Not Find(Of Control)(F, "pnOptions").Visible Then Return
+                                      Log = Find(Of Control)(F, "lblText").Text
+                                      F.Close()
+                                  End Sub
+            Tick.Start()
+            Core.NETCore.EDI.EDIOnline.SetNew(IxleZa.EDI.PCL.GetInterface)
+            Dim Saved = Threading.SynchronizationContext.Current
+            WindowsFormsSynchronizationContext.AutoInstall = False
+            Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+            Try
+                Dim Ok = Core.NETCore.EDI.EDIOnline.GetInterface.FullEDITransport(New List(Of Core.NETCore.EDI.FullEDIProduct) From {New Core.NETCore.EDI.FullEDIProduct With {.IDSkupina = Product, .Qty = Qty}}, Supplier)
+                Return Tuple.Create(Ok, Log)
+            Finally
+                WindowsFormsSynchronizationContext.AutoInstall = True
+                Threading.SynchronizationContext.SetSynchronizationContext(Saved)
+            End Try
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' EDIFullTransfer: 3 pcs of our product go to the supplier, whose stock (5) drops to 2; its
+    ''' delivery note comes back as a received delivery note of our product, taken on stock and locked.
+    ''' </summary>
+    <Fact>
+    Public Sub FullTransfer_OrdersAtTheSupplierAndReceivesItsDeliveryNoteOnStock()
+        File.WriteAllText(Path.Combine(Store, "sklad.txt"), Code & ";BOSCH;5;80;Filtr")
+        Dim R = FullTransfer(3)
+        Assert.True(R.Item1, R.Item2)
+        Assert.Equal({Tuple.Create(Product, 3.0)}, Items("DL%"))
+        Assert.Equal(Code & ";BOSCH;2;80;Filtr", File.ReadAllText(Path.Combine(Store, "sklad.txt")).Trim)
+        Assert.Equal(1, CInt(Value("SELECT isnull(Uzamceno,0) FROM DOKLADY WHERE ID_Kontakt=@ID", Supplier)))
+    End Sub
+
+    ''' <summary>A product the supplier does not have makes no order there and no document here; the dialog says so.</summary>
+    <Fact>
+    Public Sub FullTransfer_ProductNotAtTheSupplierMakesNoDocument()
+        File.WriteAllText(Path.Combine(Store, "sklad.txt"), Code & ";BOSCH;0;80;Filtr")
+        Dim R = FullTransfer(3)
+        Assert.False(R.Item1)
+        Assert.Contains("nebyla vytvořena žádná objednávka", R.Item2)
+        Assert.Empty(Items("%"))
+    End Sub
+
+    ''' <summary>
+    ''' OBJED_DODAV's EDI send for a supplier on the Web2WS service (EDI type 1), opened as 053's order
+    ''' editor does (EDIOnline.OnlineExportOrder): the items are checked, the order goes to the service
+    ''' as an ordinary order (the order type the service lists), which takes it from its stock; our
+    ''' order is marked sent.
+    ''' </summary>
+    <Fact>
+    Public Sub SendForm_SendsTheSupplierOrderThroughWeb2WS()
+        File.WriteAllText(Path.Combine(Store, "sklad.txt"), "MP-100;;10;50;Filtr")
+        File.WriteAllText(Path.Combine(Store, "typy.txt"), "BezneObjednani")
+        Value("UPDATE SYSTEM_Kontakty SET EDISupplierWSType=1 WHERE ID=@ID", Supplier)
+        Dim Order = CInt(Value("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, ID_Kontakt, Cislo_Objednavky) VALUES (2, getdate(), @ID, N'WEB2WS-OBJ'); SELECT SCOPE_IDENTITY()", Supplier))
+        Value("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, Cizi_Kod, Mnozstvi) VALUES (@ID, " & Product & ", N'MP-100', 4)", Order)
+        Core.NETCore.EDI.EDIOnline.SetNew(IxleZa.EDI.PCL.GetInterface)
+        Dim Parent As New Ixleza.Controls.IForm
+        Parent.Show()
+        Core.NETCore.EDI.EDIOnline.GetInterface.OnlineExportOrder(Parent, Order, Supplier)
+        Using F = Application.OpenForms.OfType(Of IxleZa.EDI.frmOdeslatObjednavky).Last
+            Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext)
+            Find(Of Ixleza.Controls.IStandardButton)(F, "btnGetEdiOnline").PerformClick()
+            Dim Till = Now.AddSeconds(30)
+            Do
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop Until F.Finished OrElse Now > Till
+            Assert.Contains("Odeslání úspěšné", Find(Of Control)(F, "txtResult").Text)
+        End Using
+        Assert.Equal("MP-100;;6;50;Filtr", File.ReadAllText(Path.Combine(Store, "sklad.txt")).Trim)
+        Assert.True(File.Exists(Path.Combine(Store, "objednavky", "zak1", "1.xml")))
+        Assert.Equal(1, CInt(Value("SELECT Je_Odeslano FROM OBJEDNAVKY WHERE ID=@ID", Order)))
+    End Sub
+#End Region
+
+#Region "MotoProfil"
+    ''' <summary>
+    ''' Points the program's endpoint WSMotoKlientSoap (its configuration file) at the MotoProfil
+    ''' stand-in of this run, started on its port with this test's store and the supplier's login to it.
+    ''' </summary>
+    Private Function Motoprofil() As Action(Of Integer)
+        ' The screen makes its client and calls the service on the window's thread (see Web2WS above).
+        Context = Threading.SynchronizationContext.Current
+        ContextSaved = True
+        WindowsFormsSynchronizationContext.AutoInstall = False
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+        MotoprofilWS.Server.Start(Port(1), Store)
+        Dim Map As New Configuration.ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
+        Dim Config = Configuration.ConfigurationManager.OpenMappedExeConfiguration(Map, Configuration.ConfigurationUserLevel.None)
+        Dim Client = CType(Config.GetSection("system.serviceModel/client"), ServiceModel.Configuration.ClientSection)
+        Dim Endpoint = Client.Endpoints.Cast(Of ServiceModel.Configuration.ChannelEndpointElement).Single(Function(x) x.Name = "WSMotoKlientSoap")
+        If Endpoint.Address.Port <> Port(1) Then
+            Endpoint.Address = New Uri("http://127.0.0.1:" & Port(1) & "/")
+            Config.Save()
+            Configuration.ConfigurationManager.RefreshSection("system.serviceModel/client")
+        End If
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "FIKS1;K77")
+        Return Sub(IDStredisko) Value("INSERT INTO SYSTEM_Kontakty_EDISettings (IDPartner, IDStredisko, OnlineWSConfiguration) VALUES (@ID, " & IDStredisko & ", N'<Configuration fiks=""FIKS1"" nr_kontrahenta_motonet=""K77""/>')", Supplier)
+    End Function
+
+    ''' <summary>
+    ''' ImportPrijDodListyMP: the service's delivery note of today becomes a received delivery note of
+    ''' our product (its code in the minicross); its line priced "*" is left out.
+    ''' </summary>
+    <Fact>
+    Public Sub Motoprofil_DeliveryNotesOfTheServiceAreImported()
+        Dim Conf = Motoprofil()
+        Directory.CreateDirectory(Path.Combine(Store, "dodaci"))
+        File.WriteAllLines(Path.Combine(Store, "dodaci", "31.txt"), {Date.Today.ToString("yyyy-MM-dd") & "|MPDL-1", "|MP-100|ks|80|23|3", "|MP-999|ks|*|23|1"})
+        ' A message box the screen shows (a failed fetch) is closed and its text fails the test.
+        Dim Messages As New List(Of String)
+        Using Tick As New Timer With {.Interval = 100}, F As New IxleZa.EDI.ImportPrijDodListyMP(Supplier)
+            AddHandler Tick.Tick, Sub()
+                                      Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso x IsNot F)
+                                      If Dlg Is Nothing Then Return
+                                      Dim Text = Dlg.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                      Messages.Add(If(Text Is Nothing, Dlg.Text, CStr(Text.GetValue(Dlg))))
+                                      Dlg.Close()
+                                  End Sub
+            Tick.Start()
+            F.Show()
+            Application.DoEvents()
+            Dim Centre = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboStredisko")
+            Centre.SelectedIndex = 0
+            Conf(CInt(Centre.Value))
+            Find(Of Ixleza.Controls.IStandardButton)(F, "btnGetEdiOnline").PerformClick()
+            Dim Grid = Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(F, "grd")
+            Assert.Equal(1, Grid.Rows.Count)
+            Grid.Rows(0).Cells("Selected").Value = True
+            Find(Of Ixleza.Controls.IStandardButton)(F, "btn_ImportStart").PerformClick()
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal({Tuple.Create(Product, 3.0)}, Items("MPDL-1"))
+    End Sub
+#End Region
+
+End Class
