@@ -94,7 +94,7 @@ Public Class frmStrukturaSkupina
                                 "					Locked=" & IIf(chkLockCards.Checked, 1, 0) & " " & _
                                 "FROM			SKLAD_CIS_ProduktoveSkupiny " & _
                                 "WHERE		ID=" & iID
-            oCmd.Parameters.AddWithValue("@Nazev", Left(txtNazev.Text, 100))
+            oCmd.Parameters.AddWithValue("@Nazev", Strings.Left(txtNazev.Text, 100))
             ' All three combos need a selected item. If one has none, this line throws, the
             ' handler reports the error and the UPDATE is skipped.
             oCmd.Parameters.AddWithValue("@ID_Manager", CboManager.SelectedItem.DataValue)
@@ -102,7 +102,7 @@ Public Class frmStrukturaSkupina
             oCmd.Parameters.AddWithValue("@ID_Manager3", CboManager3.SelectedItem.DataValue)
             ' Only the first 35 characters of the customs code are saved, although the editor
             ' accepts 100. A 40-character code loses its last 5.
-            oCmd.Parameters.AddWithValue("@CelniKod", Left(txtCelniKod.Text, 35))
+            oCmd.Parameters.AddWithValue("@CelniKod", Strings.Left(txtCelniKod.Text, 35))
             oCmd.ExecuteNonQuery()
 
         Catch ex As Exception

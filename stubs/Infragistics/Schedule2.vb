@@ -513,11 +513,13 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Enum TrackBarButtonLocation
         [Default] = 0 : Left : Right : None : Both
         BothSides
+        RightOrBottom
     End Enum
     Public Enum TickmarkLocation
         [Default] = 0 : TopOrLeft : BottomOrRight : Both : None
         Inside
         BothSides = Both
+        OppositeToThumb
     End Enum
     Public Enum TrackBarViewStyle
         [Default] = 0 : Standard : Office2007 : ExcelWithPercent

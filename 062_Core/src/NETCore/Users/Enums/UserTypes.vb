@@ -40,5 +40,9 @@ Public Enum UserTypes
     Support = Employee
     ''' <summary>Vyrizujici nabidky odberateli (036): vsechny osoby, jako All.</summary>
     SupervisorUser = All
+    ''' <summary>Spravci struktury katalogu (022 frmStrukturaSkupina): zamestnanci, jako Employee.</summary>
+    Employees = Employee
+    ''' <summary>Spravci podskupin (022 frmStrukturaPodskupina): zamestnanci, jako Employee.</summary>
+    Manager = Employee
 End Enum
 End Namespace

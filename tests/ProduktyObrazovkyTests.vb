@@ -1,0 +1,62 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' 022 Produkty's screens that the main window opens: the catalogue structure (SKLAD_STRUKTURA,
+''' frmStruktura) with its groups, subgroups and card counts and its lock tool, and the price
+''' action's info window (frmAkceInfo, opened by 020's ctlInfoPanel_Akce) with the action's items.
+''' </summary>
+<Collection("Start")>
+Public Class ProduktyObrazovkyTests
+    Implements IDisposable
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM SKLAD_Produkty_Akce_Polozky WHERE ID_Akce IN (SELECT ID FROM SKLAD_Produkty_Akce WHERE Nazev LIKE 'T022E%')")
+        Value("DELETE FROM SKLAD_Produkty_Akce WHERE Nazev LIKE 'T022E%'")
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022E%'")
+        Value("DELETE FROM SKLAD_CIS_ProduktoveSkupiny WHERE Nazev LIKE 'T022E%'")
+    End Sub
+
+    Private Shared Function Radek(Grid As UltraGrid, Nazev As String, Optional Sloupec As String = "Nazev") As UltraGridRow
+        Return Grid.Rows.Cast(Of UltraGridRow).Single(Function(r) CStr(r.Cells(Sloupec).Value) = Nazev)
+    End Function
+
+    <Fact>
+    Public Sub SkladStruktura_GroupShownWithCountsAndLocked()
+        Dim Sk = CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev) VALUES (1, 0, 'T022E Sk'); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev) VALUES (2, " & Sk & ", 'T022E Pod')")
+        Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, ID_Skupina) VALUES ('T022E1', 1, " & Sk & ")")
+        Using F As New IxleZa.Produkty.frmStruktura With {.ModuleKey = "SKLAD_STRUKTURA"}
+            F.Show()
+            Dim Grid = Find(Of UltraGrid)(F, "Grd")
+            Dim Skupina = Radek(Grid, "T022E Sk")
+            Assert.Equal(1, CInt(Skupina.Cells("Pocet").Value))
+            Assert.Equal(1, CInt(Skupina.Cells("PocetPodskupin").Value))
+            Skupina.Selected = True
+            Grid.ActiveRow = Skupina
+            Dim Lista = DirectCast(F.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(F), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+            GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Lista, {Lista.Tools("SetLocked")})
+        End Using
+        Assert.Equal(1, CInt(Value("SELECT Locked FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", Sk)))
+    End Sub
+
+    <Fact>
+    Public Sub AkceInfo_ActionWithItsItemShown()
+        Dim Akce = CInt(Value("INSERT INTO SKLAD_Produkty_Akce (Nazev, Popis, Datum_Od, Datum_Do) VALUES ('T022E Akce', 'Jarni sleva', '2026-03-01', '2026-03-31'); SELECT SCOPE_IDENTITY()"))
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T022E2', 1); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_Produkty_Akce_Polozky (ID_Akce, ID_Produkt, Cena, Poznamka) VALUES (" & Akce & ", " & Produkt & ", 99, 'T022E')")
+        Using F As New IxleZa.Produkty.frmAkceInfo(Akce)
+            F.Show()
+            Assert.StartsWith("T022E Akce (od ", Find(Of Core.IxlezaCaption)(F, "IxlezaCaption1").Caption)
+            Dim Polozka = Radek(Find(Of UltraGrid)(F, "Grd"), "T022E2", "Kod_Zbozi")
+            Assert.Equal(99.0, CDbl(Polozka.Cells("Cena").Value))
+        End Using
+    End Sub
+
+End Class
