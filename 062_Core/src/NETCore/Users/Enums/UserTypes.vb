@@ -42,5 +42,9 @@ Public Enum UserTypes
     SupervisorUser = All
     ''' <summary>Ridici rozvozu (tisk paragonu a dobropisu 052), jako RidicKurýr.</summary>
     Ridic = 5
+    ''' <summary>Spravci struktury katalogu (022 frmStrukturaSkupina): zamestnanci, jako Employee.</summary>
+    Employees = Employee
+    ''' <summary>Spravci podskupin (022 frmStrukturaPodskupina): zamestnanci, jako Employee.</summary>
+    Manager = Employee
 End Enum
 End Namespace
