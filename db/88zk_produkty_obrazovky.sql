@@ -7,13 +7,7 @@ GO
 ALTER TABLE SKLAD_CIS_Sortimenty ADD Locked int NULL, Quality int NULL, Priority int NULL
 GO
 
--- Price actions (022 frmAkceInfo, which 020's ctlInfoPanel_Akce opens): name, description and
--- validity; their items are SKLAD_Produkty_Akce_Polozky (88u_vydejky_editor.sql).
-CREATE TABLE SKLAD_Produkty_Akce (
-    ID int IDENTITY(1,1) PRIMARY KEY,
-    Nazev nvarchar(100) NULL,
-    Popis nvarchar(max) NULL,
-    Datum_Od datetime NULL,
-    Datum_Do datetime NULL
-)
+-- Price actions (022 frmAkceInfo, which 020's ctlInfoPanel_Akce opens; the table is made in
+-- 88zd_objednavky_editor.sql): their description.
+ALTER TABLE SKLAD_Produkty_Akce ADD Popis nvarchar(max) NULL
 GO
