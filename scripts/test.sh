@@ -11,6 +11,9 @@ bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true
 rm -rf "$IXLEZA_PG_DATA"
 bash stubs/SqlServer/start.sh
 trap 'bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true' EXIT
+# 023's MotoProfil test serves the configuration's WSMotoKlientSoap endpoint on a port that follows the
+# database port (tests/EDIWeb2WSTests.vb); the configuration says so before the run reads it.
+sed -i -E "/name=\"WSMotoKlientSoap\"/s#http://127\.0\.0\.1:[0-9]+/#http://127.0.0.1:$((24000 + IXLEZA_SQL_PORT % 1000 * 2 + 1))/#" bin/IxleZa.Tests.dll.config
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 set +e
 log=$(mktemp)

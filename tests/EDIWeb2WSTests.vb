@@ -224,7 +224,7 @@ Public Class EDIWeb2WSTests
             Conf(CInt(Centre.Value))
             Find(Of Ixleza.Controls.IStandardButton)(F, "btnGetEdiOnline").PerformClick()
             Dim Grid = Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(F, "grd")
-            Assert.Equal(1, Grid.Rows.Count)
+            Assert.True(Grid.Rows.Count = 1, String.Join(" | ", Messages))
             Grid.Rows(0).Cells("Selected").Value = True
             Find(Of Ixleza.Controls.IStandardButton)(F, "btn_ImportStart").PerformClick()
         End Using
