@@ -943,6 +943,8 @@ Public Class IFormMainBar
         MonthStart = CurrentMonth
         LastSevenDays = LastWeek
         NextDays = LastDay
+        ' Automaticke objednavky (053 frmAutomateOrders): aktualni rok.
+        AktualniRok = ThisYear
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

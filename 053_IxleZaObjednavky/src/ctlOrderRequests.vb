@@ -4,7 +4,8 @@ Imports Core.NETCore.Database
 Imports Core.NETCore.UI
 
 Imports System.Runtime.Remoting
-Imports Core.Objednavky.Dodavatele
+Imports Core.NETCore.Objednavky
+Imports Core
 Imports Infragistics.Win.UltraWinListView
 Imports Infragistics.Win
 
@@ -522,7 +523,7 @@ Public Class ctlOrderRequests
                                 ' on, paused lines are skipped. Neither operator short-circuits,
                                 ' so WorkStateID is queried even when the setting is off. This
                                 ' pause check exists only in the single-group branch.
-                                If Setting.SettingForObjednavky.PausedItems And Core.Objednavky.Odberatele.Objednavka.WorkStateID(IDItem) = 0 _
+                                If Setting.SettingForObjednavky.PausedItems And Core.NETCore.Objednavky.Odberatele.Objednavka.WorkStateID(IDItem) = 0 _
                                Or Not Setting.SettingForObjednavky.PausedItems Then
                                     Try
                                         cmDetail = New SqlClient.SqlCommand("SELECT * FROM OBJEDNAVKY_Polozky WHERE ID=" & IDItem, Database.Connection)
@@ -580,7 +581,7 @@ Public Class ctlOrderRequests
                         Dim Litem As UltraWinListView.UltraListViewItem
                         For Each Litem In lstOrders.SelectedItems
                             Dim ID As Integer = CInt(Val((Litem.Tag & "")))
-                            Core.Objednavky.Odberatele.Objednavka.WorkStateID(ID) = 0
+                            Core.NETCore.Objednavky.Odberatele.Objednavka.WorkStateID(ID) = 0
                         Next
                         InitListAsync()
                     End If
@@ -592,7 +593,7 @@ Public Class ctlOrderRequests
                             Dim ID As Integer = CInt(Val((Litem.Tag & "")))
                             ' Any non-zero WorkStateID shows as Paused. StatusOK writes 0 to allow
                             ' the line again.
-                            Core.Objednavky.Odberatele.Objednavka.WorkStateID(ID) = -2
+                            Core.NETCore.Objednavky.Odberatele.Objednavka.WorkStateID(ID) = -2
                         Next
                         InitListAsync()
                     End If

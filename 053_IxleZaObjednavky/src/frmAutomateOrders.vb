@@ -1,6 +1,7 @@
 Imports Infragistics.Win.UltraWinGrid
 Imports InterfaceDefinition.WSExchange.WSExchangeOrders
 Imports Ixleza.Controls
+Imports Ixleza.Controls.TSaver
 Imports Core.NETCore.Objednavky.Automation
 Imports InterfaceDefinition.ClassesWS
 Imports InterfaceDefinition

@@ -275,6 +275,7 @@ Namespace Infragistics.Win.UltraWinGrid
             End Set
         End Property
         Public Property NodeStyle As Integer
+        Public Property GroupByRowExpansionStyle As GroupByRowExpansionStyle
     End Class
 
     Public Class GroupByBox

@@ -36,6 +36,8 @@ Namespace Infragistics.Win.UltraWinListView
                 Return Shown.Items.OfType(Of UltraListViewItem).ToList
             End Get
         End Property
+        ' What the caller keeps with the group (053 ctlOrderRequests: the supplier's ID).
+        Public Property Tag As Object
     End Class
 
     ''' <summary>The list's groups by key; each is also a group of the underlying ListView.</summary>
@@ -63,6 +65,10 @@ Namespace Infragistics.Win.UltraWinListView
         End Sub
         Public Overloads Function Exists(key As String) As Boolean
             Return Item(key) IsNot Nothing
+        End Function
+        ' A key built from a data reader's value (053 ctlOrderRequests).
+        Public Overloads Function Exists(key As Object) As Boolean
+            Return Exists(CStr(key))
         End Function
         Public Overloads Sub AddRange(groups As UltraListViewGroup())
             For Each g In groups

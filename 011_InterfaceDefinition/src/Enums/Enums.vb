@@ -124,6 +124,8 @@ Namespace Enums
         Stazena = 11
         Sklad_CRATE = 12
         Programovani = 130
+        ''' <summary>Bezna objednavka pro prijem zbozi (053 frmAutomateOrders, automaticke objednavky dodavatelum).</summary>
+        PrijemZbozi = Bezna
     End Enum
 
     ''' <summary>

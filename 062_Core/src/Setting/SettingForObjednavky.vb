@@ -37,5 +37,12 @@ Public Class SettingForObjednavky
         End Get
     End Property
 
+    ''' <summary>Pozastavene polozky (OBJEDNAVKY_Polozky.WorkStateID jine nez 0) se neobjednavaji (053 ctlOrderRequests).</summary>
+    Public Shared ReadOnly Property PausedItems() As Boolean
+        Get
+            Return Val(Hodnota(100053210)) = 1
+        End Get
+    End Property
+
 End Class
 End Namespace

@@ -167,5 +167,10 @@ Public Class UI
         Multitask.StartPosition = FormStartPosition.Manual
         Multitask.Location = New Point(Plocha.Right - Multitask.Width, If(Position = TaskFormPosition.RightToTop, Plocha.Top, Plocha.Bottom - Multitask.Height))
     End Sub
+
+    ''' <summary>Pruh InsideProgressShow bez procesu (nacitani seznamu na pozadi, 053 ctlOrderRequests).</summary>
+    Public Shared Sub InsideProgressShow(ByVal Owner As Control)
+        InsideProgressShow(Owner, Nothing, "Načítání")
+    End Sub
 End Class
 End Namespace

@@ -20,5 +20,12 @@ Public Class Orders
     Public Shared Function Realizace_ZobrazovatNedostupne(ByVal IDUzivatel As Integer) As Boolean
         Return UserInterface.Hodnota(SET_Realizace_ZobrazovatNedostupne, IDUzivatel)
     End Function
+
+    Friend Const SET_ShowWhsOrdersByDefault As Integer = 30000210
+
+    ''' <summary>Pozadavky na objednani (053 ctlOrderRequests) ukazuji i skladove objednavky (prepinac SO).</summary>
+    Public Shared Function ShowWhsOrdersByDefault(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(SET_ShowWhsOrdersByDefault, IDUzivatel)
+    End Function
 End Class
 End Namespace

@@ -87,5 +87,10 @@ Public Enum Events
     CustomerOrderAddingToQuickRelease = 130
     evTransitionItemsEshopChange = 131
     evTransitionItemsEshopAccept = 132
+    ''' <summary>Nakup (053 pozadavky na objednani, ctlOrderRequests): nove polozky objednavek dodavatelum,
+    ''' prijate polozky objednavek dodavatelum, automaticky vytvorene objednavky dodavatelum.</summary>
+    NewSupplierOrderItems = 210
+    SupplierOrderItemsReceived = 211
+    NewPurchasingAuto = 212
 End Enum
 End Namespace

@@ -22,5 +22,13 @@ Public MustInherit Class IxlezaInterface_Objednavky
     ''' <summary>Rychla objednavka vybranych skupin zbozi.</summary>
     Public MustOverride Function UIShowFastOrder(ByVal Parent As Ixleza.Controls.IForm, ByVal GroupIDs As List(Of Integer)) As Integer
 
+    ''' <summary>
+    ''' Zalozi bez pruvodce objednavku u dodavatele IDDodavatel pro stredisko a sklad relace Session,
+    ''' v mene dodavatele; Skupina je skupina objednavek. Vraci ID objednavky (053 ctlOrderRequests).
+    ''' </summary>
+    Public Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDodavatel As Integer, Optional ByVal Skupina As String = "") As Integer
+        Return Objednavka.Create(Session, IDDodavatel, Partneri.Partner.IDCurrency(IDDodavatel), 1, Skupina)
+    End Function
+
 End Class
 End Namespace
