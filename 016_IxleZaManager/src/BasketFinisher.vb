@@ -59,7 +59,7 @@ Public Class BasketFinisher
         Public Property IDs As List(Of Integer)
         Public Property Akce As FinishAction = FinishAction.Objednavka
         Public Property Poznamka As String = ""
-        Public Property Expedice As ExpedicniMoment = ExpedicniMoment.PoPolozce
+        Public Property Expedice As [Shared].Objednavky.Enums.ExpedicniMoment = [Shared].Objednavky.Enums.ExpedicniMoment.PoPolozce
         Public Property OtevritDoklad As Boolean = False
         Public Property TisknoutDoklad As Boolean = False
         Public Property TisknoutPredExpedici As Boolean = False
@@ -69,7 +69,7 @@ Public Class BasketFinisher
         Public Property NabizetDialogSluzeb As Boolean = False
         Public Property NabizetProformaDL As Boolean = False
         Public Property OrderType As DruhObjednavky = DruhObjednavky.Standard
-        Public Property DatumRealizace As DateTime = Now
+        Public Property DatumRealizace As Date = Now
         Public Property SeparatedDocument As Boolean = False
         Public Property FinalDocumentType As OrderFinalDocumentType = OrderFinalDocumentType.Standard
         Public Property Zapujcka As Boolean = False
@@ -116,7 +116,7 @@ Public Class BasketFinisher
         {
             .Akce = fa,
             .Poznamka = "",
-            .Expedice = ExpedicniMoment.PoPolozce,
+            .Expedice = [Shared].Objednavky.Enums.ExpedicniMoment.PoPolozce,
             .OtevritDoklad = False,
             .TisknoutDoklad = True,
             .TisknoutPredExpedici = False,
@@ -199,7 +199,7 @@ Public Class BasketFinisher
                     {
                         .Akce = fa,
                         .Poznamka = f.txtPoznamka.Text,
-                        .Expedice = IIf(f.chkExpedovatKomplet.Checked = False, ExpedicniMoment.PoPolozce, ExpedicniMoment.Komplet),
+                        .Expedice = IIf(f.chkExpedovatKomplet.Checked = False, [Shared].Objednavky.Enums.ExpedicniMoment.PoPolozce, [Shared].Objednavky.Enums.ExpedicniMoment.Komplet),
                         .OtevritDoklad = f.chkOpen.Checked,
                         .TisknoutDoklad = f.chkPrint.Checked,
                         .TisknoutPredExpedici = f.chkPrintPredexpedice.Checked,
@@ -234,7 +234,7 @@ Public Class BasketFinisher
         {
             .Akce = fa,
             .Poznamka = f.txtPoznamka.Text,
-            .Expedice = IIf(f.chkExpedovatKomplet.Checked = False, ExpedicniMoment.PoPolozce, ExpedicniMoment.Komplet),
+            .Expedice = IIf(f.chkExpedovatKomplet.Checked = False, [Shared].Objednavky.Enums.ExpedicniMoment.PoPolozce, [Shared].Objednavky.Enums.ExpedicniMoment.Komplet),
             .OtevritDoklad = f.chkOpen.Checked,
             .TisknoutDoklad = f.chkPrint.Checked,
             .TisknoutPredExpedici = f.chkPrintPredexpedice.Checked,

@@ -159,7 +159,7 @@ Partial Public Class Manager_MJVeSkladech
                 End If
 
                 Dim iMnozstvi As Double = 1
-                Dim IDProdukt As Integer = Produkty.UI.List_Produkty(Me.iIDSkupina, Me.Grd.SelectedID, True, -1, -1, False, False, False)
+                Dim IDProdukt As Integer = NETCore.Produkty.UI.List_Produkty(Me.iIDSkupina, Me.Grd.SelectedID, True, -1, -1, False, False, False)
                 Dim MJSkladem As Double = Database.cSysnum(Me.Grd.SelectedValue("Skladem"))
                 ' Only a positive product ID from the picker continues.
                 If IDProdukt > 0 Then
@@ -175,30 +175,30 @@ Partial Public Class Manager_MJVeSkladech
                         Dim Cena As Double = Warehouse.SkladoveKarty.Karta.Cena_Skladova(IDKartaObjednani)
                         ' The purchase order must be created first, because its ID links the sales
                         ' order created next.
-                        Dim IDObjDodav As Integer = Objednavky.Dodavatele.Objednavka.CreateAnotherStore(Me.Grd.SelectedID, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko, "")
-                        Dim IDObj As Integer = Objednavky.Odberatele.Objednavka.CreateFromAnotherStore(CurrentConnection.mdCurrent.GetCurrentSessionInfo, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, Me.Grd.SelectedID, "", IDObjDodav)
+                        Dim IDObjDodav As Integer = NETCore.Objednavky.Dodavatele.Objednavka.CreateAnotherStore(Me.Grd.SelectedID, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko, "")
+                        Dim IDObj As Integer = NETCore.Objednavky.Odberatele.Objednavka.CreateFromAnotherStore(CurrentConnection.mdCurrent.GetCurrentSessionInfo, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, Me.Grd.SelectedID, "", IDObjDodav)
 
 
-                        Dim IDObjDodavPol As Integer = Objednavky.Dodavatele.Objednavka.CreateItem(Produkty.Produkt.IDDodavatel(IDProdukt), IDObjDodav, Produkty.Produkt.IDSkupina(IDProdukt), IDKarta, iMnozstvi)
-                        Dim IDObjPol As Integer = Objednavky.Odberatele.Objednavka.CreateItem(IDObj, IDProdukt, iMnozstvi, 0, Cena, Cena, 0)
+                        Dim IDObjDodavPol As Integer = NETCore.Objednavky.Dodavatele.Objednavka.CreateItem(NETCore.Produkty.Produkt.IDDodavatel(IDProdukt), IDObjDodav, NETCore.Produkty.Produkt.IDSkupina(IDProdukt), IDKarta, iMnozstvi)
+                        Dim IDObjPol As Integer = NETCore.Objednavky.Odberatele.Objednavka.CreateItem(IDObj, IDProdukt, iMnozstvi, 0, Cena, Cena, 0)
 
                         ' MJSkladem is the grid row's total for the whole group, not for the
                         ' chosen product. When it covers the requested quantity, the sales-order
                         ' item is flagged Neobjednavat.
                         If MJSkladem >= iMnozstvi Then
-                            Objednavky.Odberatele.Objednavka.Neobjednavat(IDObjPol) = True
+                            NETCore.Objednavky.Odberatele.Objednavka.Neobjednavat(IDObjPol) = True
                         End If
 
                         ' Both orders are committed only after their items exist and the flag is
                         ' set.
-                        Objednavky.Dodavatele.Objednavka.CommitOrderCreated(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDObjDodav)
-                        Objednavky.Odberatele.Objednavka.CommitOrderCreated(IDObj)
+                        NETCore.Objednavky.Dodavatele.Objednavka.CommitOrderCreated(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDObjDodav)
+                        NETCore.Objednavky.Odberatele.Objednavka.CommitOrderCreated(IDObj)
 
                         ' Print settings come from the centre of the supplying warehouse. The
                         ' document printed is the sales order.
                         Dim IDStredisko As Integer = Warehouse.Sklady.IDStredisko(Me.Grd.SelectedID)
                         If Strediska.Stredisko.TiskMeziPobObj(IDStredisko) Then
-                            Dim PrintSetting As Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(Strediska.Stredisko.TiskMeziPobObj_IDReport(IDStredisko))
+                            Dim PrintSetting As [Shared].Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(Strediska.Stredisko.TiskMeziPobObj_IDReport(IDStredisko))
                             If Strediska.Stredisko.TiskMeziPobObj_TiskPresVS(IDStredisko) Then
                                 Printing.Print.PrintOnVirtualPrinter(Strediska.Stredisko.TiskMeziPobObj_IDReport(IDStredisko), IDObj, "", "", "", "", PrintSetting.Copies, Printing.Enums.QryType.ObjednavkaZeSkladu, Strediska.Stredisko.TiskMeziPobObj_VSName(IDStredisko))
                             Else

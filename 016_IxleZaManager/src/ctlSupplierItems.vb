@@ -77,20 +77,20 @@ Public Class ctlSupplierItems
             Dim da As System.Data.SqlClient.SqlDataAdapter
             Dim ds As New DataSet
 
-            da = New SqlClient.SqlDataAdapter(Sql, Database.Connection)
+            da = New SqlClient.SqlDataAdapter(Sql, NETCore.Database.Connection)
             da.SelectCommand.Parameters.AddWithValue("@IDSkupina", iIDSkupina)
             da.Fill(ds, "Tbl")
             Grd.DataSource = ds.Tables(0)
             ' The price date comes from the price list and is set read-only after binding, so it
             ' cannot be edited in the grid.
             ds.Tables(0).Columns("Datum_Akt").ReadOnly = True
-            Database.Close(da)
+            NETCore.Database.Close(da)
 
         Catch ex As Exception
 
             ' When loading fails, the error is passed to the handler and the grid keeps its
             ' previous data source.
-            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
         End Try
 
@@ -167,7 +167,7 @@ Public Class ctlSupplierItems
             ' The width is locked so that the fit-to-width resizing keeps the button column at 25.
             .Columns("CopyButton").LockedWidth = True
             .Columns("CopyButton").AutoSizeMode = ColumnAutoSizeMode.None
-            .Columns("CopyButton").ButtonDisplayStyle = ButtonDisplayStyle.Always
+            .Columns("CopyButton").ButtonDisplayStyle = UltraWinGrid.ButtonDisplayStyle.Always
             .Columns("CopyButton").Style = ColumnStyle.Button
             .Columns("CopyButton").CellButtonAppearance.Image = My.Resources.Copy
             .Columns("CopyButton").CellButtonAppearance.ImageHAlign = HAlign.Center
@@ -190,7 +190,7 @@ Public Class ctlSupplierItems
                 Clipboard.SetDataObject(e.Cell.Row.Cells("Cizi_Kod").Value, False)
 
             Catch ex As Exception
-                ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+                NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
             End Try
 

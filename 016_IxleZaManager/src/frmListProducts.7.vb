@@ -33,7 +33,7 @@ Imports IxleZa.Cross
 
 Partial Public Class frmListProducts
     Inherits Ixleza.Controls.NForm
-    Implements Cross.Manager.IListProducts
+    Implements IListProducts
 
 #Region " Supplier info "
     Private Sub Grd_MouseEnterElement(ByVal sender As Object, ByVal e As Infragistics.Win.UIElementEventArgs) Handles Grd.MouseEnterElement
@@ -331,10 +331,10 @@ Partial Public Class frmListProducts
     ''' <summary>
     ''' These overloads expose the base modal dialog through IListProducts.
     ''' </summary>
-    Public Overloads Function ShowDialog() As System.Windows.Forms.DialogResult Implements Cross.Manager.IListProducts.ShowDialog
+    Public Overloads Function ShowDialog() As System.Windows.Forms.DialogResult Implements IListProducts.ShowDialog
         Return MyBase.ShowDialog()
     End Function
-    Public Overloads Function ShowDialog(owner As System.Windows.Forms.IWin32Window) As System.Windows.Forms.DialogResult Implements Cross.Manager.IListProducts.ShowDialog
+    Public Overloads Function ShowDialog(owner As System.Windows.Forms.IWin32Window) As System.Windows.Forms.DialogResult Implements IListProducts.ShowDialog
         Return MyBase.ShowDialog(owner)
     End Function
 

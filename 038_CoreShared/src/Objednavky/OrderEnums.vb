@@ -50,5 +50,8 @@ End Enum
 Public Enum ExpedicniMoment
   Ihned = 1
   Kompletni = 2
+  ' Jak je jmenuje uzavreni kosiku kontaktniho centra (016 BasketFinisher): po polozkach, komplet.
+  PoPolozce = Ihned
+  Komplet = Kompletni
 End Enum
 End Namespace

@@ -53,6 +53,8 @@ Public Class ExchangeRates
         ' The contracts' items (048): a contract's document and its foreign-currency payments.
         UkoncenyDoklad = Agreement
         Zahraniční_platby = Payment
+        ' Obchodni kurz prodeje, jak jej bere akce sluzby kontaktniho centra (016 FrmAkceSluzba).
+        ObchodnaMena = SellInvoice
         ' The supplier orders of the statistics (041).
         DODAVATELSKE_FAKTURY = BuyInvoice
         ' The rates that 023's supplier imports name: documents received from a supplier.

@@ -33,6 +33,10 @@ Public Class SettingForSkladProdukty
         Dynamic = Dynamicke
         PodleSkladoveKarty = Zakladni
         VolneZadani = JmenoPozice
+        ' Jak je jmenuje pozice polozky kontaktniho centra (016 ctlPosition).
+        FasrProNaskladneni_1 = RozvrzeniUmisteni
+        ProsteUmisteniVRegulich_3 = SekceRadaRegal_Oddil_PolicePatro
+        JenSkupiny_4 = JmenoPozice
     End Enum
 
     ''' <summary>Pozice patri kartam (WHCard), nebo skupinam zbozi (WHGroup).</summary>
@@ -51,6 +55,9 @@ Public Class SettingForSkladProdukty
         SkladoveKarty = WHCard
         SkladoveSkupiny = WHGroup
         Conditions = WHGroup
+        ' Jak je jmenuje okno pozic kontaktniho centra (016 frmPosition).
+        Polozka = WHCard
+        Skupina = WHGroup
     End Enum
 
     ''' <summary>Typ umisteni ve skladu IDSklad (radek 70000001, spolecny vsem skladum).</summary>

@@ -32,5 +32,15 @@ Public Class Sluzba
             Database.Close(cm)
         End Try
     End Function
+    ''' <summary>Nazev karty sluzby IDSluzba (SKLAD_Produkty.Nazev_2); prazdny, kdyz karta neni.</summary>
+    Public Shared Function Nazev(ByVal IDSluzba As Integer) As String
+        Dim cm As New SqlCommand("SELECT Nazev_2 FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDSluzba)
+            Return Trim(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

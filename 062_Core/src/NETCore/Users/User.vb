@@ -437,10 +437,25 @@ Public Class User
     End Enum
 
     ''' <summary>Co role uzivatele skryva v cenach (UZIVATELE_Role).</summary>
-    Public Structure RolePriceViewInfo
+    Public Structure RolePriceViewConfig
         Public HideSupplier As Boolean
         Public HideBuyPrice As Boolean
+        ''' <summary>Kterou nakupni cenu role ukazuje (UZIVATELE_Role.PriceViewType); bez role primou.</summary>
+        Public ViewType As RolePriceOption
+        ''' <summary>Prirazka v procentech k ukazovane nakupni cene (UZIVATELE_Role.PriceViewPercentAdd).</summary>
+        Public PercentAdd As Double
     End Structure
+
+    ''' <summary>Nakupni cena, kterou role ukazuje: prima (posledni nakupni), referencni, nebo kazda s prirazkou.</summary>
+    Public Enum RolePriceOption
+        Direct = 1
+        Reference = 2
+        DirectAddition = 3
+        ReferenceAdditon = 4
+        LastPurchace = Direct
+        LastPurchaceAdd = DirectAddition
+        ReferenceAdd = ReferenceAdditon
+    End Enum
 
     ''' <summary>Role uzivatele (UZIVATELE.ID_Role); -1, kdyz nema zadnou.</summary>
     Public Shared Function IDRole(ByVal IDUser As Integer) As Integer
@@ -502,9 +517,10 @@ Public Class User
     End Function
 
     ''' <summary>Co role uzivatele skryva v cenach; bez role nic.</summary>
-    Public Shared Function RolePriceView(ByVal IDUser As Integer) As RolePriceViewInfo
-        Dim r As New RolePriceViewInfo
-        Dim cm As New SqlCommand("SELECT R.HideSupplier, R.HideBuyPrice FROM UZIVATELE_Role R INNER JOIN UZIVATELE U ON U.ID_Role=R.ID WHERE U.ID=@ID", Database.Connection)
+    Public Shared Function RolePriceView(ByVal IDUser As Integer) As RolePriceViewConfig
+        Dim r As New RolePriceViewConfig
+        r.ViewType = RolePriceOption.Direct
+        Dim cm As New SqlCommand("SELECT R.HideSupplier, R.HideBuyPrice, R.PriceViewType, R.PriceViewPercentAdd FROM UZIVATELE_Role R INNER JOIN UZIVATELE U ON U.ID_Role=R.ID WHERE U.ID=@ID", Database.Connection)
         Dim rd As SqlDataReader = Nothing
         Try
             cm.Parameters.AddWithValue("@ID", IDUser)
@@ -512,6 +528,8 @@ Public Class User
             If rd.Read Then
                 r.HideSupplier = Val(rd("HideSupplier") & "") <> 0
                 r.HideBuyPrice = Val(rd("HideBuyPrice") & "") <> 0
+                If Val(rd("PriceViewType") & "") > 0 Then r.ViewType = CType(CInt(Val(rd("PriceViewType") & "")), RolePriceOption)
+                r.PercentAdd = Val(rd("PriceViewPercentAdd") & "")
             End If
         Finally
             Database.Close(rd, cm)

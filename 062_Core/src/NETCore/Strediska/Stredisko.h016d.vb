@@ -1,0 +1,40 @@
+Imports System.Data.SqlClient
+
+Namespace NETCore.Strediska
+''' <summary>
+''' Tisk objednavky mezi pobockami (PROVOZOVNY_CIS_Strediska.TiskMeziPobObj*): zda stredisko
+''' dodavajiciho skladu objednavku tiskne, kterym tiskopisem, na kterou tiskarnu, nebo pres
+''' virtualni tiskarnu se jmenem.
+''' </summary>
+Partial Public Class Stredisko
+    Public Shared Function TiskMeziPobObj(ByVal IDStredisko As Integer) As Boolean
+        Return Val(TiskMeziPob("TiskMeziPobObj", IDStredisko)) = 1
+    End Function
+
+    Public Shared Function TiskMeziPobObj_IDReport(ByVal IDStredisko As Integer) As Integer
+        Return CInt(Val(TiskMeziPob("TiskMeziPobObj_IDReport", IDStredisko)))
+    End Function
+
+    Public Shared Function TiskMeziPobObj_TiskPresVS(ByVal IDStredisko As Integer) As Boolean
+        Return Val(TiskMeziPob("TiskMeziPobObj_TiskPresVS", IDStredisko)) = 1
+    End Function
+
+    Public Shared Function TiskMeziPobObj_VSName(ByVal IDStredisko As Integer) As String
+        Return TiskMeziPob("TiskMeziPobObj_VSName", IDStredisko)
+    End Function
+
+    Public Shared Function TiskMeziPobObj_PrinterName(ByVal IDStredisko As Integer) As String
+        Return TiskMeziPob("TiskMeziPobObj_PrinterName", IDStredisko)
+    End Function
+
+    Private Shared Function TiskMeziPob(ByVal Sloupec As String, ByVal IDStredisko As Integer) As String
+        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDStredisko)
+            Return Trim(cm.ExecuteScalar & "")
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
+End Class
+End Namespace
