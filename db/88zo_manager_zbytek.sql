@@ -1,9 +1,4 @@
--- 016 Manager, the rest of the contact centre: the smallest quantity of a group that can be
--- ordered (an order from another warehouse, frmObjednatZeSkladu, must be a multiple of it).
-ALTER TABLE SKLAD_Produkty ADD MinOrderMJ float NULL
-GO
-
--- Which purchase price a role shows in the product list and actions (User.RolePriceView), and
+-- 016 Manager, the rest of the contact centre. Which purchase price a role shows in the product list and actions (User.RolePriceView), and
 -- the percentage added to it.
 ALTER TABLE UZIVATELE_Role ADD PriceViewType int NULL, PriceViewPercentAdd float NULL
 GO

@@ -102,4 +102,38 @@ Public Class ManagerTests
             F.Close()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' An order from another warehouse (frmObjednatZeSkladu, which the stock-in-warehouses panel
+    ''' opens) takes only multiples of the product's minimum order size: 3 of a minimum of 2 is
+    ''' refused with a message and the window stays open; 4 closes it with OK.
+    ''' </summary>
+    <Fact>
+    Public Sub OrderFromAnotherWarehouseTakesMultiplesOfTheMinimum()
+        Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016M')")
+        Dim Produkt = Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, MinOrderMJ) VALUES (2, " & Skupina & ", N'TEST016N', 2)")
+        Using F As New IxleZa.Manager.frmObjednatZeSkladu(Produkt, 1)
+            F.Show()
+            Dim Pozadavek = Find(Of Ixleza.Controls.INumericEditor)(F, "nmPozadavek")
+            Dim OK = Find(Of Button)(F, "BtnOK")
+            Pozadavek.Value = 3
+            Dim Zprava As Boolean = False
+            Using Tick As New Timer With {.Interval = 100}
+                AddHandler Tick.Tick, Sub()
+                                          For Each m As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                              If m.GetType().Name.Contains("MessageBox") AndAlso m.Visible Then Zprava = True : m.Close()
+                                          Next
+                                      End Sub
+                Tick.Start()
+                OK.PerformClick()
+                Tick.Stop()
+            End Using
+            Assert.True(Zprava)
+            Assert.True(F.Visible)
+            Pozadavek.Value = 4
+            OK.PerformClick()
+            Assert.Equal(DialogResult.OK, F.DialogResult)
+            Assert.False(F.Visible)
+        End Using
+    End Sub
 End Class
