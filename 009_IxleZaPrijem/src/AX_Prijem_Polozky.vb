@@ -58,20 +58,8 @@ Public Class AX_Prijem_Polozky
                                            "DOKLADY_Polozky.Mnozstvi_Prijem AS Mnozstvi, DOKLADY_Polozky.Cena_MJ_PoSleve, DOKLADY_Polozky.Cena_Celkem_PoSleve, DOKLADY_Polozky.Poznamka " &
                                            "FROM DOKLADY_Polozky LEFT OUTER JOIN SKLAD_Produkty ON DOKLADY_Polozky.ID_Produkt = SKLAD_Produkty.ID " &
                                            "WHERE DOKLADY_Polozky.ID_Doklad = @ID ORDER BY DOKLADY_Polozky.ID", Core.NETCore.Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", iIDDoklad)
-            Dim dt As New DataTable
-            Using da As New SqlClient.SqlDataAdapter(cm)
-                da.Fill(dt)
-            End Using
-            Grd.DataSource = dt
-            Return dt.Rows.Count
-        Catch ex As Exception
-            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
-            Return 0
-        Finally
-            Core.NETCore.Database.Close(cm)
-        End Try
+        cm.Parameters.AddWithValue("@ID", iIDDoklad)
+        Return AX_Prijemka_Polozky.Naplnit(Grd, cm)
     End Function
 
     Private Sub PoZmene()

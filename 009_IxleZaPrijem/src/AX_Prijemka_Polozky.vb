@@ -25,17 +25,24 @@ Public Class AX_Prijemka_Polozky
                                            "DOKLADY_Polozky.Cena_MJ_Nakupni, DOKLADY_Polozky.Cena_MJ_PoSleve, DOKLADY_Polozky.Cena_Celkem_PoSleve, DOKLADY_Polozky.Poznamka " &
                                            "FROM DOKLADY_Polozky LEFT OUTER JOIN SKLAD_Produkty ON DOKLADY_Polozky.ID_Produkt = SKLAD_Produkty.ID " &
                                            "WHERE DOKLADY_Polozky.ID_Prijemka = @ID ORDER BY DOKLADY_Polozky.ID", Core.NETCore.Database.Connection)
+        cm.Parameters.AddWithValue("@ID", IDPrijemka)
+        Naplnit(Grd, cm)
+    End Sub
+
+    ''' <summary>Naplni Grd radky prikazu cm (prikaz zavre) a vrati jejich pocet; chybu ohlasi a vrati 0.</summary>
+    Friend Shared Function Naplnit(ByVal Grd As Core.IxleZaGrid, ByVal cm As SqlClient.SqlCommand) As Integer
         Try
-            cm.Parameters.AddWithValue("@ID", IDPrijemka)
             Dim dt As New DataTable
             Using da As New SqlClient.SqlDataAdapter(cm)
                 da.Fill(dt)
             End Using
             Grd.DataSource = dt
+            Return dt.Rows.Count
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Return 0
         Finally
             Core.NETCore.Database.Close(cm)
         End Try
-    End Sub
+    End Function
 End Class
