@@ -100,9 +100,9 @@ Partial Public Class FrmVydejObjednavekInfo
         ' The checkboxes take their starting state from the global and per-user settings, so
         ' any designer default is overwritten.
         Me.chkUpdatePrice.Checked = Config.Global.Documents.Output.O.UpdateCustomerPriceOnDelivery
-        Me.chkPrint.Checked = Settings.User.Orders.Realizace_NabizetTisk(CurrentConnection.mdCurrent.User.ID)
-        Me.chkOpen.Checked = Settings.User.Orders.Realizace_NabizetOtevreniDokladu(CurrentConnection.mdCurrent.User.ID)
-        Me.chkNezbozoveKarty.Checked = Settings.User.UserInterface.ShowAddServiceDialog(CurrentConnection.mdCurrent.User.ID)
+        Me.chkPrint.Checked = Core.Settings.User.Orders.Realizace_NabizetTisk(CurrentConnection.mdCurrent.User.ID)
+        Me.chkOpen.Checked = Core.Settings.User.Orders.Realizace_NabizetOtevreniDokladu(CurrentConnection.mdCurrent.User.ID)
+        Me.chkNezbozoveKarty.Checked = Core.Settings.User.UserInterface.ShowAddServiceDialog(CurrentConnection.mdCurrent.User.ID)
 
         'Příjemce
         NETCore.Partneri.UI.FillListOfProvozovny(Me.CboPrijemce, Me.iItems.IDPartner, iItems.IDPrijemce, True)

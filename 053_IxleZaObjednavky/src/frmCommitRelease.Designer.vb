@@ -155,7 +155,7 @@ Partial Class frmCommitRelease
         Me.ICaptionEditForm1.BackgroundImage = CType(resources.GetObject("ICaptionEditForm1.BackgroundImage"), System.Drawing.Image)
         Me.ICaptionEditForm1.DateFrom = New Date(2016, 3, 22, 0, 0, 0, 0)
         Me.ICaptionEditForm1.DateTo = New Date(2016, 3, 22, 0, 0, 0, 0)
-        Me.ICaptionEditForm1.DefaultSearchOptions = Ixleza.Controls.SearchOptions.[Option].Im
+        Me.ICaptionEditForm1.DefaultSearchOptions = Ixleza.Controls.SearchOptions.None
         Me.ICaptionEditForm1.Description = ""
         Me.ICaptionEditForm1.Dock = System.Windows.Forms.DockStyle.Top
         Me.ICaptionEditForm1.FilterDateFrom = True

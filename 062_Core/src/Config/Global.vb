@@ -180,6 +180,12 @@ Public Class [Global]
                 Return Nastaveni(100045120) <> 0
             End Get
         End Property
+        ''' <summary>Realizace objednavek nevytvari mezikrok prikazu k expedici (SET_ID 100053220; 053 FrmVydejObjednavekInfo, 016 frmFinishBasket).</summary>
+        Public ReadOnly Property DisableIntermediateExpedition As Boolean
+            Get
+                Return Nastaveni(100053220) <> 0
+            End Get
+        End Property
     End Class
 
     Public Class Enums

@@ -3,6 +3,7 @@ Partial Module UI
     ''' <summary>Druh tisteneho dokladu, jak ho tisk objednavky odberatele (053) predava.</summary>
     Public Enum PrintedDocumentType
         Order = 1
+        Objednavka = Order
     End Enum
 
     ''' <summary>

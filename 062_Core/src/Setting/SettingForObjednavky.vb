@@ -37,5 +37,20 @@ Public Class SettingForObjednavky
         End Get
     End Property
 
+    ''' <summary>
+    ''' Realizace vydava jen mnozstvi uvolnene (pripravene) na sklad, ne vse, co je skladem
+    ''' (SET_ID 100053221; plati pro vsechna strediska).
+    ''' </summary>
+    Public Shared Function ExpedovatPouzePripraveneMnozstvi(ByVal IDStredisko As Integer) As Boolean
+        Return Val(Hodnota(100053221)) = 1
+    End Function
+
+    ''' <summary>Polozky objednane u dodavatele se pri realizaci vydavaji podle skladu, i kdyz se jinak vydava jen pripravene (SET_ID 100053222).</summary>
+    Public Shared ReadOnly Property ExpedovatObjednaneuDodavatele() As Boolean
+        Get
+            Return Val(Hodnota(100053222)) = 1
+        End Get
+    End Property
+
 End Class
 End Namespace

@@ -110,6 +110,93 @@ Partial Public Class AutoFinisher
                 Return UnitPrice * QtyRemain
             End Get
         End Property
+
+        ' Realizace objednavek (053 FrmVydejObjednavek.4, FrmVydejObjednavekInfo).
+        Public Property QtyOrdered As Double
+        ''' <summary>Skladem primo tento produkt (bez zamenitelnych produktu skupiny).</summary>
+        Public Property QtyAvailableDirect As Double
+        Public Property QtyCancelled As Double
+        Public Property QtyDelivered As Double
+        Public Property QtyReleasedCurrent As Double
+        Public Property QtyReleasedCurrentCommited As Double
+        ''' <summary>Poznamka objednavky.</summary>
+        Public Property OrderDesc As String = ""
+        Public Property AvailState As Integer
+        Public Property ReleaseState As OrderReleaseStates = OrderReleaseStates.ITEM_NOT_STARTED
+        Public Property ItemPrepareState As OrderPreparingStates = OrderPreparingStates.ITEM_NOT_STARTED
+        Public Property IDOdeslaniZpusob As Integer
+        Public Property PriceRemain As Double
+        ''' <summary>Polozka je objednana u dodavatele.</summary>
+        Public Property OrderedFromSupplier As Boolean
+        Public Property ItemType As Doklady.Vydane.Enums.TypPolozky = Doklady.Vydane.Enums.TypPolozky.Zbozi
+        Public Property IsWaiting As Boolean
+        Public Property HasDocumentAlready As Boolean
+        ''' <summary>Prodejni cena za jednotku pred slevou.</summary>
+        Public Property EndUnitPrice As Double
+        ''' <summary>Sazba DPH v procentech.</summary>
+        Public Property VAT As Double
+
+        Public Sub New()
+        End Sub
+
+        ''' <summary>
+        ''' Polozka ze seznamu realizace (radek FrmVydejObjednavek); kod a znacku produktu
+        ''' nacte z katalogu.
+        ''' </summary>
+        Public Sub New(ByVal ID As Object, ByVal IDOrder As Object, ByVal IDProdukt As Object, ByVal QtyOrdered As Object, ByVal QtyRemain As Object, ByVal QtyAvailable As Object,
+                       ByVal QtyAvailableDirect As Object, ByVal QtyCancelled As Object, ByVal QtyDelivered As Object, ByVal OrderNumber As String, ByVal OrderDesc As String,
+                       ByVal AvailState As Object, ByVal ReleaseState As OrderReleaseStates, ByVal IDOdeslaniZpusob As Integer, ByVal PriceRemain As Object,
+                       ByVal QtyReleasedCurrent As Object, ByVal QtyReleasedCurrentCommited As Object, ByVal QtyReleased As Object, ByVal OrderDate As Object,
+                       ByVal OrderedFromSupplier As Object, ByVal ItemType As Object, ByVal IsWaiting As Object, ByVal HasDocumentAlready As Object)
+            Me.ID = CInt(ID) : Me.IDOrder = CInt(IDOrder) : Me.IDProdukt = CInt(IDProdukt)
+            Me.QtyOrdered = Val(QtyOrdered & "") : Me.QtyRemain = Val(QtyRemain & "") : Me.QtyAvailable = Val(QtyAvailable & "")
+            Me.QtyAvailableDirect = Val(QtyAvailableDirect & "") : Me.QtyCancelled = Val(QtyCancelled & "") : Me.QtyDelivered = Val(QtyDelivered & "")
+            Me.OrderNumber = OrderNumber : Me.OrderDesc = OrderDesc : Me.AvailState = CInt(Val(AvailState & "")) : Me.ReleaseState = ReleaseState
+            Me.IDOdeslaniZpusob = IDOdeslaniZpusob : Me.PriceRemain = Val(PriceRemain & "")
+            Me.QtyReleasedCurrent = Val(QtyReleasedCurrent & "") : Me.QtyReleasedCurrentCommited = Val(QtyReleasedCurrentCommited & "") : Me.QtyReleased = Val(QtyReleased & "")
+            If IsDate(OrderDate) Then Me.OrderDate = CDate(OrderDate)
+            Me.OrderedFromSupplier = Val(OrderedFromSupplier & "") <> 0
+            Me.ItemType = CType(CInt(Val(ItemType & "")), Doklady.Vydane.Enums.TypPolozky)
+            Me.IsWaiting = Val(IsWaiting & "") <> 0 : Me.HasDocumentAlready = Val(HasDocumentAlready & "") <> 0
+            Dim cm As New SqlCommand("SELECT isnull(P.Kod_Zbozi,''), isnull(D.JeDodavatel_Zkratka,'') FROM SKLAD_Produkty P LEFT JOIN SYSTEM_Kontakty D ON D.ID = P.ID_Dodavatel WHERE P.ID=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", Me.IDProdukt)
+                Using r As SqlDataReader = cm.ExecuteReader
+                    If r.Read Then Me.Cislo = Trim(r(0) & "") : Me.BrandName = Trim(r(1) & "")
+                End Using
+            Finally
+                Database.Close(cm)
+            End Try
+        End Sub
+
+        ''' <summary>
+        ''' Polozku mezitim zmenil nekdo jiny: v databazi ma jine objednane, dodane nebo zrusene mnozstvi,
+        ''' nez s jakym byla nactena, nebo uz neni.
+        ''' </summary>
+        Public ReadOnly Property IsChanged As Boolean
+            Get
+                Dim cm As New SqlCommand("SELECT isnull(Mnozstvi,0), isnull(Mnozstvi_Dodano,0), isnull(Mnozstvi_Zruseno,0) FROM OBJEDNAVKY_Polozky WHERE ID=@ID", Database.Connection)
+                Try
+                    cm.Parameters.AddWithValue("@ID", ID)
+                    Using r As SqlDataReader = cm.ExecuteReader
+                        If Not r.Read Then Return True
+                        Return Math.Abs(CDbl(r(0)) - QtyOrdered) > 0.0001 OrElse Math.Abs(CDbl(r(1)) - QtyDelivered) > 0.0001 OrElse Math.Abs(CDbl(r(2)) - QtyCancelled) > 0.0001
+                    End Using
+                Finally
+                    Database.Close(cm)
+                End Try
+            End Get
+        End Property
+
+        ''' <summary>Polozka byla v realizaci vydana (True prevede ItemPrepareState na ITEM_FINISHED).</summary>
+        Public Property IsFinished As Boolean
+            Get
+                Return ItemPrepareState = OrderPreparingStates.ITEM_FINISHED
+            End Get
+            Set(ByVal value As Boolean)
+                ItemPrepareState = If(value, OrderPreparingStates.ITEM_FINISHED, OrderPreparingStates.ITEM_NOT_STARTED)
+            End Set
+        End Property
     End Class
 End Class
 End Namespace

@@ -27,5 +27,14 @@ Public Class AutoFinisherUI
         Naplnit(Cbo, Selected, Globalni, {"Ponechat na dokladu", "Vynechat", "Samostatný doklad"})
     End Sub
 
+    ''' <summary>
+    ''' Priprava objednavek k vychystani pro stredisko a sklad relace (053 FrmVydejObjednavek, nastroj
+    ''' Priprava): uvolni, co lze vydat ze skladu; True, kdyz se neco uvolnilo.
+    ''' </summary>
+    Public Shared Function ShowUIAutoPrepare() As Boolean
+        Dim S As CurrentConnection.CurrentSessionInfo = CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Return AutoReleaseUI.ReleaseOrdersDialog(S.IDStredisko, S.IDSklad)
+    End Function
+
 End Class
 End Namespace

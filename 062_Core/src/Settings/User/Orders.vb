@@ -20,5 +20,15 @@ Public Class Orders
     Public Shared Function Realizace_ZobrazovatNedostupne(ByVal IDUzivatel As Integer) As Boolean
         Return UserInterface.Hodnota(SET_Realizace_ZobrazovatNedostupne, IDUzivatel)
     End Function
+
+    ''' <summary>Realizace objednavek: po vytvoreni dokladu nabidnout tisk (053 FrmVydejObjednavekInfo).</summary>
+    Public Shared Function Realizace_NabizetTisk(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(30000221, IDUzivatel)
+    End Function
+
+    ''' <summary>Realizace objednavek: vytvoreny doklad otevrit.</summary>
+    Public Shared Function Realizace_NabizetOtevreniDokladu(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(30000222, IDUzivatel)
+    End Function
 End Class
 End Namespace

@@ -135,6 +135,10 @@ Public Class UserInterface
             If Name.StartsWith(BaseKey) AndAlso Name.EndsWith(Suffix) Then Global.System.IO.File.Delete(File)
         Next
     End Sub
+    ''' <summary>Po vytvoreni dokladu z realizace objednavek nabidnout pridani nezbozovych polozek (053 FrmVydejObjednavekInfo).</summary>
+    Public Shared Function ShowAddServiceDialog(ByVal IDUzivatel As Integer) As Boolean
+        Return UserInterface.Hodnota(30000220, IDUzivatel)
+    End Function
 End Class
 
 ''' <summary>Osobni nastaveni kontaktniho centra (GLOBAL_Setting_User): s fakturou tisknout i dodaci listy.</summary>

@@ -195,6 +195,8 @@ Namespace NETCore.Doklady.Vydane.Enums
         Produkt = Zbozi
         Material = Zbozi
         Katalogovy = 130
+        ''' <summary>Katalogova polozka (zbozi), jak ji bere realizace objednavek (053).</summary>
+        katPolozka = Zbozi
     End Enum
 
     ''' <summary>Smer pohybu polozky dokladu (DOKLADY_Polozky.ID_DruhPohybu): prijem 1 (zaloha), vydej 2.</summary>

@@ -87,5 +87,8 @@ Public Enum Events
     CustomerOrderAddingToQuickRelease = 130
     evTransitionItemsEshopChange = 131
     evTransitionItemsEshopAccept = 132
+    ''' <summary>Realizace objednavek (053 FrmVydejObjednavekInfo): prikaz k expedici vytvoren, vytisten.</summary>
+    ExpedicniPrikaz_Vytvoren = 220
+    ExpedicniPrikaz_Tisk_Provedeno = 221
 End Enum
 End Namespace

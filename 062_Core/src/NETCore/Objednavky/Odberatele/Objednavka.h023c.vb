@@ -1,7 +1,8 @@
 Namespace NETCore.Objednavky.Odberatele
 Partial Public Class Objednavka
     ''' <summary>Dopravni sluzba objednavky odberatele (OBJEDNAVKY.ID_Doprava); -1 zadna.</summary>
-    Public Shared Function IDDoprava(ByVal ID As Integer) As Integer
+    Public Shared Property IDDoprava(ByVal ID As Integer) As Integer
+        Get
         Dim cm As New SqlCommand("SELECT isnull(ID_Doprava,-1) FROM OBJEDNAVKY WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", ID)
@@ -10,7 +11,11 @@ Partial Public Class Objednavka
         Finally
             Database.Close(cm)
         End Try
-    End Function
+        End Get
+        Set(ByVal value As Integer)
+            Provest("UPDATE OBJEDNAVKY SET ID_Doprava=@H WHERE ID=@ID", ID, value)
+        End Set
+    End Property
 End Class
 
 End Namespace

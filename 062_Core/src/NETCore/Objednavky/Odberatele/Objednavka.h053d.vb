@@ -7,6 +7,8 @@ Partial Public Class Objednavka
     Public Enum ZpusbZmenyKurzu
         ZachovatCizMenu = 1
         ZachovatZakladniMenu = 2
+        ''' <summary>Cena v zakladni mene je dana, cizi se z ni vypocte kurzem (053 frmZamenaPolozky).</summary>
+        KurzVypoctem = ZachovatZakladniMenu
     End Enum
 
     ''' <summary>Marze objednavky: prodej bez DPH proti posledni nakupni cene skladovych karet polozek.</summary>

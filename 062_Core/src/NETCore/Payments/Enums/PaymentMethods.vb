@@ -15,5 +15,6 @@ Public Enum PaymentMethods
     Geis = 7
     Paypal = 8
     Card = Karta
+    Platba_v_hotovosti = Cash
 End Enum
 End Namespace

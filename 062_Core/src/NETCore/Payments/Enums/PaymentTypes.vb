@@ -26,5 +26,8 @@ Public Enum PaymentTypes
     FaktureZalohova = BankTransfer
     Incoming = BankTransfer
     Pohledavka = BankTransfer
+    ' Jak je jmenuje realizace objednavek (053 FrmVydejObjednavekInfo).
+    Prevodni_prikaz = BankTransfer
+    Platba_v_hotovosti = Cash
 End Enum
 End Namespace
