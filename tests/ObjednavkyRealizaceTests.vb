@@ -56,9 +56,9 @@ Public Class ObjednavkyRealizaceTests
 
     ''' <summary>
     ''' Opens OBJEDNAVKY_REALIZACE as RunModuleInternal does, selects the order's rows once the list has
-    ''' them and clicks Add; Realise drives FrmVydejObjednavekInfo, every other window is answered OK.
+    ''' them and clicks Tool (Add); Realise drives FrmVydejObjednavekInfo, every other window is answered Answer.
     ''' </summary>
-    Private Shared Sub AddFromList(IDObjednavka As Integer, Count As Integer, Realise As Action(Of Form))
+    Private Shared Sub AddFromList(IDObjednavka As Integer, Count As Integer, Realise As Action(Of Form), Optional Tool As String = "Add", Optional Answer As DialogResult = DialogResult.OK)
         Using F As New FrmVydejObjednavek With {.ModuleKey = "OBJEDNAVKY_REALIZACE"}
             F.Show()
             Dim Bar = DirectCast(F.GetType.GetProperty("UltraToolbarsManager1", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(F), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
@@ -88,11 +88,11 @@ Public Class ObjednavkyRealizaceTests
                                           If TypeOf d Is FrmVydejObjednavekInfo Then
                                               d.BeginInvoke(New MethodInvoker(Sub() Realise(d)))
                                           Else
-                                              d.BeginInvoke(New MethodInvoker(Sub() d.DialogResult = DialogResult.OK))
+                                              d.BeginInvoke(New MethodInvoker(Sub() d.DialogResult = Answer))
                                           End If
                                       End Sub
                 Tick.Start()
-                ClickTool("Add")
+                ClickTool(Tool)
                 Application.DoEvents()
                 Tick.Stop()
             End Using
@@ -149,5 +149,19 @@ Public Class ObjednavkyRealizaceTests
                            End Sub)
         Assert.False(Opened)
         Assert.Equal(0.0, CDbl(Value("SELECT isnull(Mnozstvi_Dodano,0) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
+    End Sub
+
+    <Fact>
+    Public Sub OBJEDNAVKY_REALIZACE_ReleaseOrdersReleasesWhatTheStockCovers()
+        ' 12 in stock for 10 + 5 ordered: 10 and 2 are released to the warehouse.
+        Value("UPDATE SKLAD_Karty SET MJ_FIFO=12 WHERE ID_Produkt=@ID", IDProdukt)
+        Dim ID = CustomerOrder(10, 5)
+        Try
+            AddFromList(ID, 2, Sub(d) d.Close(), "ReleaseOrders", DialogResult.Yes)
+            Dim Uvolneno = Function(MJ As Integer) CDbl(Value("SELECT isnull(sum(R.Mnozstvi),0) FROM OBJEDNAVKY_Polozky_Release R JOIN OBJEDNAVKY_Polozky P ON P.ID=R.IDPolozka WHERE P.ID_Objednavka=@ID AND P.Mnozstvi=" & MJ, ID))
+            Assert.Equal({10.0, 2.0}, {Uvolneno(10), Uvolneno(5)})
+        Finally
+            Value("DELETE FROM OBJEDNAVKY_Polozky_Release WHERE IDPolozka IN (SELECT ID FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID)", ID)
+        End Try
     End Sub
 End Class
