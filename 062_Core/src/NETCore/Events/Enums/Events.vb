@@ -92,5 +92,8 @@ Public Enum Events
     NewSupplierOrderItems = 210
     SupplierOrderItemsReceived = 211
     NewPurchasingAuto = 212
+    ''' <summary>Realizace objednavek (053 FrmVydejObjednavekInfo): prikaz k expedici vytvoren, vytisten.</summary>
+    ExpedicniPrikaz_Vytvoren = 220
+    ExpedicniPrikaz_Tisk_Provedeno = 221
 End Enum
 End Namespace
