@@ -100,4 +100,6 @@ Public Enum SearchOptions
     ID = Exact
     ''' <summary>Karta skupiny (022): bez hledani, jako StartWith.</summary>
     NoSearch = StartWith
+    ''' <summary>IOS (008 frmIOS): hledani behem psani, jako StartWith.</summary>
+    Live = StartWith
 End Enum

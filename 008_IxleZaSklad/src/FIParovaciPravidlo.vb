@@ -15,7 +15,7 @@ Public Class FIParovaciPravidlo
         ' Add any initialization after the InitializeComponent() call.
         iIDSupplier = IDSupplier
         ' Shows the supplier as "ID - name", e.g. "42 - name".
-        lblDodavatel.Text = iIDSupplier & " - " & Partneri.Partner.Nazev(iIDSupplier)
+        lblDodavatel.Text = iIDSupplier & " - " & Core.NETCore.Partneri.Partner.Nazev(iIDSupplier)
         SetProgress()
         SetTlacitka()
     End Sub

@@ -39,7 +39,7 @@ Partial Public Class ctlPravidlaVyrobcu
 
         ' Search columns are registered only in the Simple system state. In other states the
         ' caption offers no search columns from here.
-        If CoreProperties.CoreInfo.State = SystemState.Simple Then
+        If Core.CoreProperties.CoreInfo.State = SystemState.Simple Then
             Me.IxlezaCaptionPV.AddSearchColumn("Typ pravidla", "Typ", True)
             Me.IxlezaCaptionPV.AddSearchColumn("Objednací číslo", "Cizi_Kod", True)
             Me.IxlezaCaptionPV.AddSearchColumn("Prefix", "Prefix", True)
@@ -101,7 +101,7 @@ Partial Public Class ctlPravidlaVyrobcu
                 Me.GrdPV.LoadDataAsync(qry, True, Me.ParentForm, "Cizi_Kod")
 
         Catch ex As Exception
-            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             ' Set even if building the query failed or the grid is still loading. Loaded means a
             ' load was attempted, not that rows are present.
@@ -200,7 +200,7 @@ Partial Public Class ctlPravidlaVyrobcu
                     ' old rows.
                     Nacist()
                 Catch ex As Exception
-                    NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+                    Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
                 Finally
                     Database.Close(cmd)
                 End Try
@@ -220,7 +220,7 @@ Partial Public Class ctlPravidlaVyrobcu
 
                     Nacist()
                 Catch ex As Exception
-                    NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+                    Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
                 Finally
                     Database.Close(cmd)
                 End Try

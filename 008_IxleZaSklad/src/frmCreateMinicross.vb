@@ -15,7 +15,7 @@ Public Class frmCreateMinicross
         'nastavení procesu
         Dim bgMinicross As New Core.NETCore.PRProcessParametrs(1000, 9) '1000ms interval 
         bgMinicross.IsCancelationPendig = True
-        bgMinicross.ProcessExpensiveLevels = Core.NETCore.Enums.ProcessExpensiveLevels.ExpensiveLevelUrget
+        bgMinicross.ProcessExpensiveLevels = Core.NETCore.ThreadProcessing.Enums.ProcessExpensiveLevels.ExpensiveLevelUrget
         bgMinicross.WriteToLocalizaceText = True
         bgMinicross.ProcessHeader = "Tvorba minicrossu"
         bg = New Core.NETCore.ThreadProcessing.LocalProcess("", bgMinicross)

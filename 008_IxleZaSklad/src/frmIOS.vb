@@ -29,9 +29,9 @@ Public Class frmIOS
         If IDDodavatel < 1 Then Exit Sub
 
         lblIDDodavatele.Text = IDDodavatel
-        lblNazevDodavatele.Text = Nazev(IDDodavatel)
+        lblNazevDodavatele.Text = Core.NETCore.Partneri.Partner.Nazev(IDDodavatel)
 
-        ICaptionEditForm1.Description = IDDodavatel & " - " & Nazev(IDDodavatel)
+        ICaptionEditForm1.Description = IDDodavatel & " - " & Core.NETCore.Partneri.Partner.Nazev(IDDodavatel)
 
         Nacist()
 
@@ -142,10 +142,10 @@ Public Class frmIOS
 
         ' Yes limits the update to new cards. No asks for a second confirmation, and a second No
         ' cancels.
-        If UI.MsgboxTranslated("DOPLNIT JEN PRO NOVÉ KARTY PRODUKTŮ (SKUPINY)?" & vbCrLf & vbCrLf & "(NE = AKTUALIZUJÍ SE VŠECHNY KARTY!)", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Doplnění čísla výrobce do karet produktů", "") = MsgBoxResult.Yes Then
+        If Ixleza.Controls.UI.MsgboxTranslated("DOPLNIT JEN PRO NOVÉ KARTY PRODUKTŮ (SKUPINY)?" & vbCrLf & vbCrLf & "(NE = AKTUALIZUJÍ SE VŠECHNY KARTY!)", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Doplnění čísla výrobce do karet produktů", "") = MsgBoxResult.Yes Then
             JenNoveKarty = True
         Else
-            If UI.MsgboxTranslated("AKTUALIZACE VŠECH KARET TRVÁ VELMI DLOUHO, OPRAVDU SPUSTIT?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Doplnění čísla výrobce do karet produktů", "") = MsgBoxResult.Yes Then
+            If Ixleza.Controls.UI.MsgboxTranslated("AKTUALIZACE VŠECH KARET TRVÁ VELMI DLOUHO, OPRAVDU SPUSTIT?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Doplnění čísla výrobce do karet produktů", "") = MsgBoxResult.Yes Then
                 JenNoveKarty = False
             Else
                 MsgBox("STORNO!", MsgBoxStyle.Exclamation)

@@ -38,5 +38,7 @@ Namespace Enums
         Editace = _Edit
         ' Karta skupiny 022 (ctlOEList, frmOE).
         Create = _New
+        ' Parovaci pravidlo IOS (008 ctlPravidlaParovaci): novy zaznam.
+        InsertMode = _New
     End Enum
 End Namespace

@@ -39,5 +39,11 @@ Public Enum SystemState
     NormalStart = AP_WORKING
     ''' <summary>Program bezi (053 ctlCeny nacita prava k cenam jen v nem), jako AP_WORKING.</summary>
     Production = AP_WORKING
+    ''' <summary>Rezimy jinych vydani programu (HelpDesk, zjednoduseny, KDS, sprava), ve kterych panely IOS 008
+    ''' nabizeji hledani; start je tady nenastavuje.</summary>
+    IxleZaHelpDesk = 200
+    Simple = 201
+    KDS = 202
+    Administration = 203
 End Enum
 End Namespace

@@ -112,7 +112,7 @@ Public Class IOS
 
     ''' <summary>
     ''' Vyrobce polozky podle pravidel (i pred p, v, w a koncovym z); -1, kdyz zadne neplati. Upraveny je kod
-    ''' po orezani pravidla (Odrezat na zacatku, OdrezatZa na konci).
+    ''' po orezani pravidla (Odrezat znaku na zacatku, OdrezatZa znaku na konci; cisla, jak je zadava davkovy import).
     ''' </summary>
     Private Shared Function Vyrobce(ByVal Pravidla As List(Of Pravidlo), ByVal Kod As String, ByVal Znacka As String, ByVal Prefix As String, ByRef Upraveny As String) As Integer
         For Each Typ As String In {"i", "p", "v", "w", "z"}
@@ -128,8 +128,9 @@ Public Class IOS
                 End Select
                 If Not Plati Then Continue For
                 Upraveny = Kod
-                If p.Odrezat <> "" AndAlso Upraveny.StartsWith(p.Odrezat, StringComparison.OrdinalIgnoreCase) Then Upraveny = Upraveny.Substring(p.Odrezat.Length)
-                If p.OdrezatZa <> "" AndAlso Upraveny.EndsWith(p.OdrezatZa, StringComparison.OrdinalIgnoreCase) Then Upraveny = Upraveny.Substring(0, Upraveny.Length - p.OdrezatZa.Length)
+                Dim Pred As Integer = CInt(Val(p.Odrezat)), Za As Integer = CInt(Val(p.OdrezatZa))
+                If Pred > 0 Then Upraveny = If(Pred < Upraveny.Length, Upraveny.Substring(Pred), "")
+                If Za > 0 Then Upraveny = If(Za < Upraveny.Length, Upraveny.Substring(0, Upraveny.Length - Za), "")
                 Return p.IDVyrobce
             Next
         Next

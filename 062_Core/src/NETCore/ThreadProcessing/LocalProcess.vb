@@ -135,6 +135,14 @@ Public Class LocalProcess
         RaiseEvent ProcessStateChanged(Me)
     End Sub
 
+    ''' <summary>
+    ''' Proces podle parametru (008 frmCreateMinicross): zruseni povoli IsCancelationPendig, narocnost
+    ''' a popis (ProcessHeader) vezme z parametru, interval (ms) je Timeout.
+    ''' </summary>
+    Public Sub New(ByVal Command As String, ByVal Parametry As PRProcessParametrs)
+        Me.New(Command, Parametry.Interval, ResultTypes.NoResult, Parametry.IsCancelationPendig, Parametry.WriteToLocalizaceText, Parametry.ProcessExpensiveLevels, Parametry.ProcessHeader)
+    End Sub
+
     ''' <summary>Zruseni bylo zadano (Cancel), proces jeste bezi.</summary>
     Public Event CancelationPendig()
 End Class

@@ -64,5 +64,7 @@ Public Enum EventsPrivate
     Refresh_Dodacilisty = 91
     ''' <summary>Do skladu pribyla nova pozice (008 seznam skupin se znovu nacte).</summary>
     EventOnNewWearhousePositionAdded = 102
+    ''' <summary>Obecny zaznam do protokolu udalosti (008 stazeni dat dodavatele, frmDodavatelSelection).</summary>
+    Obecna = 200
 End Enum
 End Namespace
