@@ -26,10 +26,7 @@ Public Class AX_Prijem_Polozky
     Private iExRateDivide As Boolean = False
 
     Public Sub New()
-        Grd = New Core.IxleZaGrid
-        Grd.Dock = DockStyle.Fill
-        Grd.Name = "Grd"
-        Me.Controls.Add(Grd)
+        Grd = AX_Prijemka_Polozky.PridatGrid(Me)
     End Sub
 
     ''' <summary>

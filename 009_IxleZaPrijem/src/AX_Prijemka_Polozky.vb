@@ -11,11 +11,15 @@ Public Class AX_Prijemka_Polozky
     Private iIDDodavatel As Integer = -1
 
     Public Sub New()
-        Grd = New Core.IxleZaGrid
-        Grd.Dock = DockStyle.Fill
-        Grd.Name = "Grd"
-        Me.Controls.Add(Grd)
+        Grd = PridatGrid(Me)
     End Sub
+
+    ''' <summary>Prida ovladaci Owner grid polozek (Grd) roztazeny pres cely ovladac a vrati ho.</summary>
+    Friend Shared Function PridatGrid(ByVal Owner As Control) As Core.IxleZaGrid
+        Dim Grd As New Core.IxleZaGrid With {.Dock = DockStyle.Fill, .Name = "Grd"}
+        Owner.Controls.Add(Grd)
+        Return Grd
+    End Function
 
     ''' <summary>Nacte polozky prijemky IDPrijemka (dodavatel IDDodavatel).</summary>
     Public Sub Nacist(ByVal IDPrijemka As Integer, ByVal IDDodavatel As Integer)
