@@ -147,7 +147,7 @@ Public Class CenoveAkce
 
                     ' True marks the ID as a new record that does not yet exist in
                     ' SKLAD_Produkty_Akce.
-                    Dim FRM_Akce As New frmAkce(NewID("SKLAD_Produkty_Akce"), True)
+                    Dim FRM_Akce As New frmAkce(Database.NewID("SKLAD_Produkty_Akce"), True)
                     FRM_Akce.Show(Me.ParentForm)
 
                     Nacist()

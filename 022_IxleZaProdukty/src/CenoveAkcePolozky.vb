@@ -176,7 +176,7 @@ Public Class CenoveAkcePolozky
 
     Private Sub Grd_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles Grd.InitializeLayout
         Try
-            e.Layout.Override.CellClickAction = CellClickAction.RowSelect
+            e.Layout.Override.CellClickAction = UltraWinGrid.CellClickAction.RowSelect
             e.Layout.Bands(0).Override.AllowRowFiltering = Infragistics.Win.DefaultableBoolean.True
             e.Layout.AutoFitStyle = AutoFitStyle.ExtendLastColumn
             ' Columns 0 to 2 are ID, Sleva and ID_Typ, taken from the column order of the Nacist

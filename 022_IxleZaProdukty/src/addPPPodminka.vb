@@ -1,6 +1,7 @@
 Option Strict Off
 Imports System.Windows.Forms
 Imports System.Data.SqlClient
+Imports Core
 Imports Core.NETCore
 Imports Ixleza.Controls
 Imports Ixleza.Controls.Enums

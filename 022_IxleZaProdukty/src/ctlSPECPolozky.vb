@@ -28,10 +28,10 @@ Public Class ctlSPECPolozky
                     "					SKLAD_Produkty_Akce_SPEC.Nazev , " & _
                     "					SKLAD_Produkty_Akce_SPEC.Popis,   " & _
                     "					CASE " & _
-                    "					WHEN	 isnull(IDEvaluation,-1) = " & CType(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.Undefined, Integer) & " THEN '" & Core.NETCore.Marketing.UI.GetNameOfEvaluation(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.Undefined) & "'  " & _
-                    "					WHEN	 isnull(IDEvaluation,-1) = " & CType(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.Percentages, Integer) & " THEN '" & Core.NETCore.Marketing.UI.GetNameOfEvaluation(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.Percentages) & "'  " & _
-                    "					WHEN	 isnull(IDEvaluation,-1) = " & CType(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.Standart, Integer) & " THEN '" & Core.NETCore.Marketing.UI.GetNameOfEvaluation(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.Standart) & "'  " & _
-                    "					WHEN	 isnull(IDEvaluation,-1) = " & CType(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.AverageValue, Integer) & " THEN '" & Core.NETCore.Marketing.UI.GetNameOfEvaluation(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.AverageValue) & "'  " & _
+                    "					WHEN	 isnull(IDEvaluation,-1) = " & CType(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes._NA, Integer) & " THEN '" & Core.NETCore.Marketing.UI.GetNameOfEvaluation(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes._NA) & "'  " & _
+                    "					WHEN	 isnull(IDEvaluation,-1) = " & CType(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.OneDay, Integer) & " THEN '" & Core.NETCore.Marketing.UI.GetNameOfEvaluation(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.OneDay) & "'  " & _
+                    "					WHEN	 isnull(IDEvaluation,-1) = " & CType(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.OneOrder, Integer) & " THEN '" & Core.NETCore.Marketing.UI.GetNameOfEvaluation(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.OneOrder) & "'  " & _
+                    "					WHEN	 isnull(IDEvaluation,-1) = " & CType(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.ActionRange, Integer) & " THEN '" & Core.NETCore.Marketing.UI.GetNameOfEvaluation(InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.ActionRange) & "'  " & _
                     "					ELSE '' END as Vyhodnocovat" & _
                     " FROM			SKLAD_Produkty_Akce_SPEC" & _
                     " WHERE      SKLAD_Produkty_Akce_SPEC.IDAkce=" & iIDAkce

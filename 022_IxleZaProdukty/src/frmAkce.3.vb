@@ -50,9 +50,9 @@ Partial Public Class frmAkce
 
     Private Sub FillComboCilovaSkupina(SelectedValue As Integer)
         cboTypCilovaSkupina.Items.Clear()
-        cboTypCilovaSkupina.Items.Add(InterfaceDefinition.RALMETECNews.NewsItemUserType.Vsichni, "Všichni uživatelé")
-        cboTypCilovaSkupina.Items.Add(InterfaceDefinition.RALMETECNews.NewsItemUserType.Registrovani, "Pouze registrovaní uživatelé")
-        cboTypCilovaSkupina.Items.Add(InterfaceDefinition.RALMETECNews.NewsItemUserType.Nepregistrovani, "Pouze neregistrovaní uživatelé")
+        cboTypCilovaSkupina.Items.Add(InterfaceDefinition.RALMETECNews.NewsItemUserType.Everybody, "Všichni uživatelé")
+        cboTypCilovaSkupina.Items.Add(InterfaceDefinition.RALMETECNews.NewsItemUserType.RegisteredOnly, "Pouze registrovaní uživatelé")
+        cboTypCilovaSkupina.Items.Add(InterfaceDefinition.RALMETECNews.NewsItemUserType.NotRegisteredOnly, "Pouze neregistrovaní uživatelé")
         If SelectedValue > -1 Then
             For i As Integer = 0 To cboTypCilovaSkupina.Items.Count - 1
                 If cboTypCilovaSkupina.Items(i).DataValue = SelectedValue Then

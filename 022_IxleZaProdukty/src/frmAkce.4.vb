@@ -183,6 +183,7 @@ Partial Public Class frmAkce
             Cmd.CommandText = vbCrLf & _
                 " DELETE FROM SKLAD_Produkty_Akce WHERE ID=" & iID & vbCrLf & _
                  " DELETE FROM SKLAD_Produkty_Akce_Polozky WHERE ID_Akce=" & iID
+            Cmd.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
         Finally

@@ -2,7 +2,7 @@ Imports Ixleza.Extensions.Validation
 Imports Ixleza.Core.Login
 Imports IxleZa.Core.NETCore.Database
 Imports IxleZa.Core.NETCore.Globals
-Imports IxleZa.Core.NETCore.UI
+Imports Core.NETCore.UI
 Imports Ixleza.DataSource
 Imports IxleZa.Core.NETCore.Queries
 Imports IxleZa.Core.NETCore.Data

@@ -62,6 +62,7 @@ Namespace Infragistics.Win.UltraWinToolbars
     Public Enum StateButtonMenuDisplayStyle
         [Default] = 0 : DisplayCheckmark : DisplayToolImage
         Inherit
+        AlwaysShowButtonText
     End Enum
 #End Region
 

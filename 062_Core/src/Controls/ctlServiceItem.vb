@@ -11,6 +11,8 @@ Public Class ctlServiceItem
         Zadefinovan = 1
         ''' <summary>Cena pro fyzickou osobu (053 sluzba objednavky), jako prodejni.</summary>
         Fyzicka_osoba = Prodejni
+        ''' <summary>Bez ceny (podminena polozka cenove akce 022 ma cenu vlastni).</summary>
+        ŻádnáCena = 250
     End Enum
 
     Public Event OnItemChange(ByVal NewID As Integer)

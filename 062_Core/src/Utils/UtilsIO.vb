@@ -9,5 +9,10 @@ Public Class UtilsIO
         Return System.IO.File.ReadAllBytes(FileName)
     End Function
 
+    ''' <summary>Pole bajtu jako proud pro cteni (napr. obrazek z databaze).</summary>
+    Public Shared Function ByteToStream(ByVal Data As Byte()) As System.IO.Stream
+        Return New System.IO.MemoryStream(Data)
+    End Function
+
 End Class
 End Namespace

@@ -121,5 +121,14 @@ Public Class Licence
         End Get
     End Property
 
+    Private iOwner As String = ""
+
+    ''' <summary>Vlastnik, pro ktereho dodavatel licenci vydal; bez nactene licence prazdny.</summary>
+    Public ReadOnly Property Owner As String
+        Get
+            Return iOwner
+        End Get
+    End Property
+
 End Class
 End Namespace

@@ -102,5 +102,16 @@ Public Class UI
         Return Lic IsNot Nothing AndAlso Lic.LicenceLoaded AndAlso Lic.ModuleLicenced(Key)
     End Function
 
+    ''' <summary>
+    ''' True, kdyz nactenou licenci vydal dodavatel pro vlastnika Dorvonia Trading (jeho e-shopy
+    ''' maji vlastni umisteni akci). Bez nactene licence False.
+    ''' </summary>
+    Public Shared ReadOnly Property IsOwnerDorvoniaTrading As Boolean
+        Get
+            Dim Lic As Licence = CurrentConnection.mdCurrent.Licence
+            Return Lic IsNot Nothing AndAlso Lic.LicenceLoaded AndAlso String.Equals(Lic.Owner, "Dorvonia Trading", StringComparison.OrdinalIgnoreCase)
+        End Get
+    End Property
+
 End Class
 End Namespace

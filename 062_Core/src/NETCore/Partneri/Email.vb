@@ -86,5 +86,25 @@ Public Class Email
             Database.Close(cm)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Adresy pro rozesilani novinek a cenovych akci (022 frmNewsletter): emailove adresy e-shopu
+    ''' (typ kontaktu 424) vsech partneru, podle ID kontaktu.
+    ''' </summary>
+    Public Shared Function GetNewsletterEmails() As SortedList(Of String, PartnerContactInfo)
+        Dim L As New SortedList(Of String, PartnerContactInfo)
+        Dim Cmd As New SqlCommand("SELECT ID, KontaktID, ObsahKontaktu FROM SYSTEM_Kontakty_SeznamKontaktu WITH (NOLOCK) WHERE TypKontaktuID = @Typ AND ObsahKontaktu LIKE '%@%' ORDER BY ID", NETCore.Database.Connection)
+        Cmd.Parameters.AddWithValue("@Typ", TypEshopEmail)
+        Dim R As SqlDataReader = Cmd.ExecuteReader
+        Try
+            While R.Read
+                L.Add(CStr(R("ID")), New PartnerContactInfo With {.GUID = CStr(R("ID")), .IDPartner = CInt(Val(R("KontaktID") & "")), .Content = Trim(R("ObsahKontaktu") & "")})
+            End While
+        Finally
+            R.Close()
+            NETCore.Database.Close(Cmd)
+        End Try
+        Return L
+    End Function
 End Class
 End Namespace

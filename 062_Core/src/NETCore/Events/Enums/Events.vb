@@ -95,5 +95,7 @@ Public Enum Events
     ''' <summary>Realizace objednavek (053 FrmVydejObjednavekInfo): prikaz k expedici vytvoren, vytisten.</summary>
     ExpedicniPrikaz_Vytvoren = 220
     ExpedicniPrikaz_Tisk_Provedeno = 221
+    ''' <summary>Cenova akce ulozena (022 frmAkce).</summary>
+    userACTION_OK_Akce_Produkty = 250
 End Enum
 End Namespace
