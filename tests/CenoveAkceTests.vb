@@ -79,10 +79,10 @@ Public Class CenoveAkceTests
             Dialogs(Sub() Nastroj(Polozky, "tbDefault", "Add"), Polozka(P1, 120))
             Dialogs(Sub() Nastroj(Polozky, "tbDefault", "Add"), Polozka(P2, 80.5))
             Assert.Equal(2, Find(Of UltraGrid)(Polozky, "Grd").Rows.Count)
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(A, "cboTypAkce").SelectedIndex = 2
             Find(Of Control)(A, "TxtNazev").Text = "T022G Akce"
             A.DT_Od.Value = #12/1/2026#
             A.DT_Do.Value = #12/31/2026#
-            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(A, "cboTypAkce").SelectedIndex = 2
             Find(Of Button)(A, "BtnOK").PerformClick()
             Nastroj(Find(Of Control)(F, "CenoveAkce1"), "UltraToolbarsManager1", "Refresh")
             Dim Radek = Find(Of UltraGrid)(F, "Grd").Rows.Cast(Of UltraGridRow).Single(Function(r) CStr(r.Cells("Nazev").Value) = "T022G Akce")
