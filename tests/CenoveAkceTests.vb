@@ -26,6 +26,8 @@ Public Class CenoveAkceTests
         Value("DELETE FROM SKLAD_Produkty_Akce_SPEC WHERE IDAkce > @ID", Posledni)
         Value("DELETE FROM SKLAD_Produkty_Akce WHERE ID > @ID", Posledni)
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022G%'")
+        Value("DELETE FROM SYSTEM_Kontakty_SeznamKontaktu WHERE ObsahKontaktu LIKE 't022g@%'")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE 'T022G%'")
     End Sub
 
     ''' <summary>Clicks a tool of the toolbar that the control holds in its field Lista.</summary>
@@ -113,6 +115,30 @@ Public Class CenoveAkceTests
             Dim Rows = Find(Of UltraGrid)(Find(Of Control)(A, "CtlSPECPolozky1"), "Grd").Rows.Cast(Of UltraGridRow)
             Assert.Equal("Při objednání", CStr(Rows.Single(Function(r) CStr(r.Cells("Nazev").Value) = "T022G Objednavka").Cells("Vyhodnocovat").Value))
             Assert.Equal("<nevyhodnocovat>", CStr(Rows.Single(Function(r) CStr(r.Cells("Nazev").Value) = "T022G Bez").Cells("Vyhodnocovat").Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Newsletter_ActionOfferedToThePartnersEshopAddresses()
+        Core.NETCore.Communication.Email.Email.SetNew(IxleZa.Email.PCL.GetInterface)
+        Dim ID = CInt(Value("INSERT INTO SKLAD_Produkty_Akce (Nazev, Popis, Datum_Od, Datum_Do) VALUES ('T022G Novinky', 'Zimni sleva', '2026-12-01', '2026-12-31'); SELECT SCOPE_IDENTITY()"))
+        Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu) VALUES ('T022G Partner', 0); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SYSTEM_Kontakty_SeznamKontaktu (KontaktID, TypKontaktuID, ObsahKontaktu) VALUES (@ID, 424, 't022g@example.cz')", Partner)
+        Using F As New IxleZa.Produkty.FrmCenoveAkce With {.ModuleKey = "CENOVE_AKCE"}
+            F.Show()
+            Find(Of UltraGrid)(F, "Grd").Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = ID).Selected = True
+            Nastroj(Find(Of Control)(F, "CenoveAkce1"), "UltraToolbarsManager1", "SendNewsletter")
+            Dim N = Application.OpenForms.OfType(Of IxleZa.Produkty.frmNewsletter)().Last()
+            Find(Of CheckBox)(N, "chkAddName").Checked = True
+            Find(Of CheckBox)(N, "chkAddDescription").Checked = True
+            Find(Of Button)(N, "BtnOK").PerformClick()
+            Application.DoEvents()
+            Using M = Application.OpenForms.OfType(Of IxleZa.Email.frmSendMultiEmail)().Last()
+                Assert.Contains("t022g@example.cz", Find(Of Infragistics.Win.UltraWinListView.UltraListView)(M, "lstPrijemci").CheckedItems.Select(Function(i) CStr(i.Value)))
+                Dim Text = Find(Of Ixleza.HTML.Editor.HTMLEditor)(M, "HtmlEditor1").DocumentHTML
+                Assert.Contains("T022G Novinky", Text)
+                Assert.Contains("Zimni sleva", Text)
+            End Using
         End Using
     End Sub
 
