@@ -8,6 +8,9 @@ Partial Public Class ILabelEmboss
         UP = 0
         Down = 1
         Emboss = UP
+        ' Jak je jmenuji formulare kontaktniho centra (016).
+        Normal = UP
+        PredefinedMode5 = Down
     End Enum
 
     Private iMode As EmbossModeList = EmbossModeList.Down

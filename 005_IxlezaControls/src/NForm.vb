@@ -16,6 +16,8 @@ Public Class NForm
         MoveNext = _NextTabControl
         ' Jmeno z designeru 022 (frmPropertyEditor): Enter potvrdi dialog.
         SendClick = _ConfirmDialog
+        ' Seznam produktu kontaktniho centra (016): Enter prejde na dalsi prvek.
+        SelectNextControl = _NextTabControl
     End Enum
 
 #Region "Local Variables"

@@ -38,6 +38,23 @@ Public Class AX_Manager_Kosik
     Public Function Add(ByVal IDProdukt As Integer, ByVal Mnozstvi As Double, ByVal IDAkce As Integer, ByVal IDSklad As Integer, ByVal PevnaCena As Boolean,
                         ByVal CenaPultova As Double, ByVal CenaProdejni As Double, ByVal Rabat As Double) As Integer
         If Not IsInitialized OrElse IDProdukt <= 0 Then Return -1
+        ' Skupina z hledani (ne produkt): produkt dodavatele a jeho cenu vybere seznam produktu.
+        If Not PevnaCena AndAlso Not Core.NETCore.Produkty.UI.IsSubProduct(IDProdukt) Then
+            Dim Seznam As IListProducts = If(ProductListInterface = Core.Settings.User.ConatactCenter.EProductListInterface.Compact, CType(New frmListProducts, IListProducts), New GetPodProdukt)
+            Try
+                Seznam.NewExternalInit(IDPartner, IDPrijemce, IDProdukt, IIf(IDSklad > 0, IDSklad, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad), IIf(Mnozstvi > 0, Mnozstvi, 1), -1, "")
+                If Seznam.ShowDialog(Me.ParentForm) <> DialogResult.OK OrElse Seznam.extIDPodprodukt <= 0 Then Return -1
+                IDProdukt = Seznam.extIDPodprodukt
+                If Seznam.extPrice IsNot Nothing Then
+                    PevnaCena = True
+                    CenaPultova = Seznam.extPrice.CenaPultovaCizi
+                    CenaProdejni = Seznam.extPrice.CenaProdejniCizi
+                    Rabat = Seznam.extPrice.RabatCelkem
+                End If
+            Finally
+                CType(Seznam, Form).Dispose()
+            End Try
+        End If
         Using cn = Core.NETCore.Database.Connection, cm As New SqlClient.SqlCommand(
             "INSERT INTO SKLAD_Kosik (ID_Produkt, ID_Zakaznik, ID_Uzivatel, ID_Stredisko, ID_Sklad, ID_Akce, Datum, Mnozstvi_Pozadavek, Cena_MJ_Pult, Cena_MJ, Rabat_Zakladni, Rabat_Dodatecny, IS_Deleted) " &
             "SELECT ID, @Zakaznik, @Uzivatel, @Stredisko, @Sklad, @Akce, getdate(), @Mnozstvi, @Pult, @Prodejni, @Rabat, 0, 0 FROM SKLAD_Produkty WHERE ID=@Produkt; SELECT SCOPE_IDENTITY()", cn)

@@ -243,7 +243,7 @@ Partial Public Class GetPodProdukt
         If newID = -1 Then
           NETCore.Objednavky.Dodavatele.Objednavka.GetInterface.Delete(IDObjednavka)
         Else
-          NETCore.Objednavky.Dodavatele.Objednavka.CommitOrderCreated(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDObjednavka, True)
+          NETCore.Objednavky.Dodavatele.Objednavka.CommitOrderCreated(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDObjednavka)
           NETCore.Objednavky.Dodavatele.Objednavka.GetInterface.Open(Me, IDObjednavka)
         End If
 
@@ -402,7 +402,7 @@ Partial Public Class GetPodProdukt
         CtlTecDocReplacement1.Initialize()
         CtlTecDocReplacement1.Hledat(NETCore.Produkty.Skupina.KodSkupiny(iIDProdukt), True)
       Case "Nahrady"
-        CtlReplacing1.initreplacing(iIDProdukt, iIDKontakt, iIDPrijemce, Settings.User.ConatactCenter.ReplacementLevels(CurrentConnection.mdCurrent.User.ID))
+        CtlReplacing1.initreplacing(iIDProdukt, iIDKontakt, iIDPrijemce, Core.Settings.User.ConatactCenter.ReplacementLevels(CurrentConnection.mdCurrent.User.ID))
       Case "Rozklady"
         CtlCrossSearchInterfaceParts1.Nacist(Cross.ctlCrossSearchInterfaceParts.crs_TypKarty.KarotaSkupina, iIDProdukt)
       Case "Obrazek"

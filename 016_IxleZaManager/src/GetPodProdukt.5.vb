@@ -220,8 +220,8 @@ Partial Public Class GetPodProdukt
             ' empty list still shows an empty label.
             lblSupplierInfo.Text = ""
 
-            Dim iList As List(Of Partneri.Dodavatel.StavySkladu.Detail) = Partneri.Dodavatel.StavySkladu.StavDetailni(Me.iIDProdukt, iSupplierID)
-            For Each JS As Partneri.Dodavatel.StavySkladu.Detail In iList
+            Dim iList As List(Of Core.NETCore.Partneri.Dodavatel.StavySkladu.Detail) = Core.NETCore.Partneri.Dodavatel.StavySkladu.StavDetailni(Me.iIDProdukt, iSupplierID)
+            For Each JS As Core.NETCore.Partneri.Dodavatel.StavySkladu.Detail In iList
                 If lblSupplierInfo.Text.Length = 0 Then
                     ' Branch names are padded to 22 characters and stock is right-aligned in 8, so
                     ' each branch takes one line of fixed width.

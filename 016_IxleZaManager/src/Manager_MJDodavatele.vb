@@ -186,8 +186,8 @@ Public Class Manager_MJDodavatele
         e.Layout.Bands(0).Columns("DatumAktualizace").Header.VisiblePosition = 3
         e.Layout.Bands(0).Columns("Skladem").Header.VisiblePosition = 4
 
-        e.Layout.Bands(0).Columns("Dodavatel").Header.Caption = LocalizedString(137)
-        e.Layout.Bands(0).Columns("Skladem").Header.Caption = LocalizedString(138)
+        e.Layout.Bands(0).Columns("Dodavatel").Header.Caption = Translator.LocalizedString(137)
+        e.Layout.Bands(0).Columns("Skladem").Header.Caption = Translator.LocalizedString(138)
         e.Layout.Bands(0).Columns("Pobocka").Header.Caption = "Pobočka"
         e.Layout.Bands(0).Columns("DatumAktualizace").Header.Caption = "Aktualizováno"
 

@@ -74,8 +74,8 @@ Partial Public Class frmListProducts : Inherits Ixleza.Controls.NForm
                 ' The VAT-inclusive prices are derived from the cells just written, so they
                 ' already contain the surcharge. Writing CenaPult and CenaZakaznik must come
                 ' first.
-                e.Row.Cells("CenaPult_sDPH").Value = CoreOld.NUMERIC_DPH_Vypocet(cSysnum(e.Row.Cells("CenaPult").Value), cSysnum(e.Row.Cells("DPHSazba").Value)).Celkem
-                e.Row.Cells("CenaZakaznik_sDPH").Value = CoreOld.NUMERIC_DPH_Vypocet(cSysnum(e.Row.Cells("CenaZakaznik").Value), cSysnum(e.Row.Cells("DPHSazba").Value)).Celkem
+                e.Row.Cells("CenaPult_sDPH").Value = Core.Shared.CoreOld.NUMERIC_DPH_Vypocet(cSysnum(e.Row.Cells("CenaPult").Value), cSysnum(e.Row.Cells("DPHSazba").Value)).Celkem
+                e.Row.Cells("CenaZakaznik_sDPH").Value = Core.Shared.CoreOld.NUMERIC_DPH_Vypocet(cSysnum(e.Row.Cells("CenaZakaznik").Value), cSysnum(e.Row.Cells("DPHSazba").Value)).Celkem
 
                 ' Numbering is one-based: row index 0 shows "1.".
                 e.Row.Cells("Poradi").Value = CStr(e.Row.Index + 1) & "."
@@ -90,7 +90,7 @@ Partial Public Class frmListProducts : Inherits Ixleza.Controls.NForm
                     Me.Grd.DisplayLayout.Bands(0).Columns("Akce_Cena").Hidden = False
                     Me.Grd.DisplayLayout.Bands(0).Columns("Akce_Cena_sDPH").Hidden = False
                     ' Akce_Cena already includes any surcharge, so this VAT figure does too.
-                    e.Row.Cells("Akce_Cena_sDPH").Value = CoreOld.NUMERIC_DPH_Vypocet(cSysnum(e.Row.Cells("Akce_Cena").Value), cSysnum(e.Row.Cells("DPHSazba").Value)).Celkem
+                    e.Row.Cells("Akce_Cena_sDPH").Value = Core.Shared.CoreOld.NUMERIC_DPH_Vypocet(cSysnum(e.Row.Cells("Akce_Cena").Value), cSysnum(e.Row.Cells("DPHSazba").Value)).Celkem
 
                     e.Row.Cells("CenaPult").Appearance.ForeColor = Color.DimGray
                     e.Row.Cells("CenaZakaznik").Appearance.ForeColor = Color.DimGray

@@ -54,7 +54,7 @@ Partial Public Class frmListProducts
                     Me.DialogResult = DialogResult.Cancel
                     Me.Close()
                 Else
-                    MsgboxTranslated(Translator.LocalizedString(394), MsgBoxStyle.Information, Nothing, "")
+                    UI.MsgboxTranslated(Translator.LocalizedString(394), MsgBoxStyle.Information, Nothing, "")
                 End If
 
             Case "mn_KP"    ' Katalogov pohled
@@ -86,7 +86,7 @@ Partial Public Class frmListProducts
                 ' A locked card shows the notice to every user, but only supervisors may go on to
                 ' change the price.
                 If Core.NETCore.Produkty.Skupina.LockedByManager(iIDProdukt) Then
-                    MsgboxTranslated("Karta je uzamčena pro editaci. Změny v kartě mohou provádět pouze její manažeři nebo správci.", MsgBoxStyle.Information, Nothing, "")
+                    UI.MsgboxTranslated("Karta je uzamčena pro editaci. Změny v kartě mohou provádět pouze její manažeři nebo správci.", MsgBoxStyle.Information, Nothing, "")
                     If Not Core.CurrentConnection.mdCurrent.User.IsSupervisor Then Exit Sub
                 End If
                 Dim cena As Double = Core.NETCore.Database.cSysnum(InputBox("Zadejte MOC", "Zadání MOC", "0"))

@@ -347,7 +347,7 @@ Partial Public Class frmListProducts
                 ' message instead of the editor.
                 Dim iidToEdit As Integer = Val(Grd.Selected.Rows(0).Cells("IDSkladKarta").Value & "")
                 If iidToEdit > 0 Then
-                    Dim frm As New Manager.frmPosition(iidToEdit, SettingForSkladProdukty.LocationLevel(Me.iIDSklad))
+                    Dim frm As New frmPosition(iidToEdit, SettingForSkladProdukty.LocationLevel(Me.iIDSklad))
                     frm.ShowDialog()
                     ' The position control is reloaded after the editor closes so it shows the
                     ' changes.
@@ -356,7 +356,7 @@ Partial Public Class frmListProducts
                     MsgboxTranslated("Produkt nemá skladovou kartu.", MsgBoxStyle.Information)
                 End If
             Case SettingForSkladProdukty.WHLocationLevel.Produkt
-                Dim frm As New Manager.frmPosition(Me.iIDProdukt, Me.iIDSklad, SettingForSkladProdukty.LocationLevel(Me.iIDSklad))
+                Dim frm As New frmPosition(Me.iIDProdukt, Me.iIDSklad, SettingForSkladProdukty.LocationLevel(Me.iIDSklad))
                 frm.ShowDialog()
                 Me.CtlPosition1.Nacist()
         End Select

@@ -83,7 +83,7 @@ Public Class PCLVydejky
     ''' <summary>
     ''' True only when the dialog ends with OK.
     ''' </summary>
-    Public Function FastInventaryRemove(IDProdukt As Int32) As Boolean
+    Public Overrides Function FastInventaryRemove(IDProdukt As Int32) As Boolean
         Dim frm As New frmFastRemove(IDProdukt)
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             Return True

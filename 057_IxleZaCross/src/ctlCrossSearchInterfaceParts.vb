@@ -28,6 +28,10 @@ Public Class ctlCrossSearchInterfaceParts
         ' Jmena z karty skupiny (022): rozklad vlastni karty.
         Produktova = crs_Vlastni
         Sada = crs_Vlastni
+        ' Jak je jmenuje seznam produktu kontaktniho centra (016): rozklad karty skupiny.
+        Produkt = crs_Vlastni
+        Katalog = crs_Vlastni
+        KarotaSkupina = crs_Vlastni
     End Enum
 
     Public Property IDTypCelku() As crs_TypKarty

@@ -944,6 +944,14 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         ''' <summary>Styl teto bunky (karta skupiny 022 meni styl bunky cisla dodavatele).</summary>
         Public Property Style As ColumnStyle
+        ''' <summary>Sirka bunky: sirka jejiho sloupce (seznam produktu 016 umisti popisek za bunku).</summary>
+        Public ReadOnly Property Width As Integer
+            Get
+                Return Column_.Width
+            End Get
+        End Property
+        ''' <summary>Vzhled vybrane bunky; prijima se, mrizka vybranou bunku kresli svym vyberem.</summary>
+        Public Property SelectedAppearance As Appearance
     End Class
 
     Public Class CellsCollection

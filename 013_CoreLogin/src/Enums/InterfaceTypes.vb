@@ -15,5 +15,9 @@ Public Enum InterfaceTypes
     EnterpriseResourcePlanning = 40
     ''' <summary>Zabezpecene rozhrani (020 IxlezaAppFramework po spusteni).</summary>
     INTERFACE_IXLEZA_SECURED = 41
+    ''' <summary>Okenni klient (jak ho jmenuje kontaktni centrum, 016).</summary>
+    Win = Standard
+    Client = Standard
+    ClientApp = Standard
 End Enum
 End Namespace

@@ -97,6 +97,8 @@ Public Class ExchangeRates
         Orderes = Order
         PurchasePrice = BuyPriceCalculation
         ProNakupniCenik = BuyPriceCalculation
+        ' Nakupni kurz objednavky dodavateli ze seznamu produktu kontaktniho centra (016).
+        Nakup = BuyPriceCalculation
     End Enum
 
     ''' <summary>

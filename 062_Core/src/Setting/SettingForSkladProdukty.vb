@@ -58,6 +58,8 @@ Public Class SettingForSkladProdukty
         ' Jak je jmenuje okno pozic kontaktniho centra (016 frmPosition).
         Polozka = WHCard
         Skupina = WHGroup
+        ' Jak je jmenuje seznam produktu kontaktniho centra (016 frmListProducts).
+        Produkt = WHGroup
     End Enum
 
     ''' <summary>Typ umisteni ve skladu IDSklad (radek 70000001, spolecny vsem skladum).</summary>

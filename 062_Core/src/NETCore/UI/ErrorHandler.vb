@@ -21,5 +21,31 @@ Public Class ErrorHandler
         HandleErr(Ex, New System.Diagnostics.StackFrame(1).GetMethod())
     End Sub
 
+    ''' <summary>Jak se chyby hlasi: jen zpravou, nebo zpravou a do logu (seznam nahrad 016 prepina pri nacitani).</summary>
+    Public Enum ErrHandlerMode
+        ShowMsgOnLog = 0
+        ShowMsgOnly = 1
+    End Enum
+
+    Private Shared iMode As ErrHandlerMode = ErrHandlerMode.ShowMsgOnLog
+    Private Shared iFormsLog As Boolean
+
+    ''' <summary>ShowMsgOnly vypne log chyb (Core.Shared IsFormsLogEnabled); ShowMsgOnLog vrati jeho predchozi nastaveni.</summary>
+    Public Shared Property HandelrMode As ErrHandlerMode
+        Get
+            Return iMode
+        End Get
+        Set(ByVal value As ErrHandlerMode)
+            If value = iMode Then Return
+            If value = ErrHandlerMode.ShowMsgOnly Then
+                iFormsLog = IsFormsLogEnabled
+                IsFormsLogEnabled = False
+            Else
+                IsFormsLogEnabled = iFormsLog
+            End If
+            iMode = value
+        End Set
+    End Property
+
 End Class
 End Namespace

@@ -14,5 +14,8 @@ Public MustInherit Class IxlezaInterface_Vydejky
     ''' <summary>Vystavi novou vydejku (partner vybrany ze seznamu) a otevre ji; vraci jeji ID, -1 bez vydejky.</summary>
     Public MustOverride Function Add() As Integer
 
+    ''' <summary>Rychly odpis produktu ze skladu (dialog 052); True, kdyz ho uzivatel potvrdi.</summary>
+    Public MustOverride Function FastInventaryRemove(ByVal IDProdukt As Integer) As Boolean
+
 End Class
 End Namespace

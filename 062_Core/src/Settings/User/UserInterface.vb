@@ -155,6 +155,8 @@ Public Class ConatactCenter
     ''' <summary>Podoba seznamu produktu v kosiku kontaktniho centra.</summary>
     Public Enum EProductListInterface
         Compact = 0
+        ''' <summary>Vyber karty produktu (016 GetPodProdukt) misto seznamu dodavatelu (frmListProducts).</summary>
+        Classic = 280
     End Enum
 
     ''' <summary>Kosik ukazuje polozky vsech stredisek, ne jen aktualniho.</summary>

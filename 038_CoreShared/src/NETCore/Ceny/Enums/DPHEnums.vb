@@ -20,6 +20,10 @@ Public Enum RefferencePriceLevel
     VelkoobchodBezDPH = 1
     ' The group card's (022) names of the two reference prices.
     Level2 = 2
+    ' Jak je jmenuje seznam produktu kontaktniho centra (016): pultova, prvni a druha cena.
+    PP = SystemDefault
+    P1 = 1
+    P2 = 2
 End Enum
 
 ''' <summary>

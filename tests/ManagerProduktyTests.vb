@@ -1,0 +1,100 @@
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' 016 Manager's product list (frmListProducts) as the contact centre's basket opens it: a group
+''' found in the search goes to the basket through the list of its suppliers' products.
+''' </summary>
+<Collection("Start")>
+Public Class ManagerProduktyTests
+    Implements IDisposable
+
+    Private Const Ours = " IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016E%')"
+
+    Public Sub New(Fixture As StartFixture)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Value("DELETE FROM SKLAD_Kosik WHERE ID_Zakaznik" & Ours)
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'TEST016E%'")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016E%'")
+    End Sub
+
+    Private Shared Function Insert(Sql As String) As Integer
+        Return CInt(Value(Sql & "; SELECT SCOPE_IDENTITY()"))
+    End Function
+
+    ''' <summary>
+    ''' Adds group Skupina for customer Zakaznik as the contact centre does (search result to the
+    ''' basket) and hands the product list that opens to Krok; returns what Add returned. A message
+    ''' box on the way fails the test.
+    ''' </summary>
+    Private Shared Function PridatSkupinu(Skupina As Integer, Zakaznik As Integer, Krok As Action(Of IxleZa.Manager.frmListProducts)) As Integer
+        Dim Vysledek As Integer
+        Dim Seznam As IxleZa.Manager.frmListProducts = Nothing
+        Dim Zprava As String = Nothing
+        Using F As New Form
+            Dim K As New IxleZa.Manager.AX_Manager_Kosik With {.IDPartner = Zakaznik, .IsInitialized = True}
+            F.Controls.Add(K)
+            F.Show()
+            Using Tick As New Timer With {.Interval = 100}
+                AddHandler Tick.Tick, Sub()
+                                          For Each m As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                              If m.GetType().Name.Contains("MessageBox") AndAlso m.Visible Then Zprava = m.Text : m.Close()
+                                              If Seznam Is Nothing AndAlso TypeOf m Is IxleZa.Manager.frmListProducts AndAlso m.Visible Then
+                                                  Seznam = DirectCast(m, IxleZa.Manager.frmListProducts)
+                                                  m.BeginInvoke(New MethodInvoker(Sub() Krok(Seznam)))
+                                              End If
+                                          Next
+                                      End Sub
+                Tick.Start()
+                Vysledek = K.Add(Skupina, 0, 0, 0, False, 0, 0, 0)
+                Tick.Stop()
+            End Using
+        End Using
+        Assert.Null(Zprava)
+        Assert.NotNull(Seznam)
+        Assert.True(Seznam.IsDisposed)
+        Return Vysledek
+    End Function
+
+    ''' <summary>
+    ''' The list shows the group's products only, the one of higher priority first; Enter on the
+    ''' chosen row puts that product (not the group) in the customer's basket.
+    ''' </summary>
+    <Fact>
+    Public Sub BasketTakesTheProductChosenInTheList()
+        Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016EG')")
+        Dim Prvni = Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, Priorita) VALUES (2, " & Skupina & ", N'TEST016EP1', 1)")
+        Dim Druhy = Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, Priorita) VALUES (2, " & Skupina & ", N'TEST016EP2', 5)")
+        Dim Jina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016EH')")
+        Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, " & Jina & ", N'TEST016EP3')")
+        Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel) VALUES (N'Test 016E A', 0, 1)")
+        Dim Radky As Integer() = Nothing
+        Dim Id = PridatSkupinu(Skupina, Zakaznik,
+                               Sub(Seznam)
+                                   Dim Grd = Find(Of UltraGrid)(Seznam, "Grd")
+                                   Radky = Grd.Rows.Cast(Of UltraGridRow).Select(Function(r) CInt(r.Cells("IDPodprodukt").Value)).ToArray
+                                   Dim Vybrany = Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("IDPodprodukt").Value) = Prvni)
+                                   Grd.Selected.Rows.Clear()
+                                   Vybrany.Selected = True
+                                   GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Grd, {New KeyEventArgs(Keys.Enter)})
+                               End Sub)
+        Assert.Equal({Druhy, Prvni}, Radky)
+        Assert.True(Id > 0)
+        Assert.Equal(Prvni, CInt(Value("SELECT ID_Produkt FROM SKLAD_Kosik WHERE ID=@ID", Id)))
+    End Sub
+
+    ''' <summary>Closing the list without choosing a product adds nothing to the basket.</summary>
+    <Fact>
+    Public Sub ClosingTheListAddsNothing()
+        Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016EK')")
+        Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, " & Skupina & ", N'TEST016EP4')")
+        Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel) VALUES (N'Test 016E B', 0, 1)")
+        Assert.Equal(-1, PridatSkupinu(Skupina, Zakaznik, Sub(Seznam) Seznam.Close()))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Kosik WHERE ID_Zakaznik=@ID", Zakaznik)))
+    End Sub
+End Class
