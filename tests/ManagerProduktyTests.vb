@@ -11,13 +11,16 @@ Public Class ManagerProduktyTests
     Implements IDisposable
 
     Private Const Ours = " IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016E%')"
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
 
     Public Sub New(Fixture As StartFixture)
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
         Value("DELETE FROM SKLAD_Kosik WHERE ID_Zakaznik" & Ours)
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'TEST016E%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016E%'")
@@ -36,6 +39,8 @@ Public Class ManagerProduktyTests
         Dim Vysledek As Integer
         Dim Seznam As IxleZa.Manager.frmListProducts = Nothing
         Dim Zprava As String = Nothing
+        Dim Chyba As Exception = Nothing
+        Dim Konec = Now.AddSeconds(30)
         Using F As New Form
             Dim K As New IxleZa.Manager.AX_Manager_Kosik With {.IDPartner = Zakaznik, .IsInitialized = True}
             F.Controls.Add(K)
@@ -46,8 +51,16 @@ Public Class ManagerProduktyTests
                                               If m.GetType().Name.Contains("MessageBox") AndAlso m.Visible Then Zprava = m.Text : m.Close()
                                               If Seznam Is Nothing AndAlso TypeOf m Is IxleZa.Manager.frmListProducts AndAlso m.Visible Then
                                                   Seznam = DirectCast(m, IxleZa.Manager.frmListProducts)
-                                                  m.BeginInvoke(New MethodInvoker(Sub() Krok(Seznam)))
+                                                  m.BeginInvoke(New MethodInvoker(Sub()
+                                                                                      Try
+                                                                                          Krok(Seznam)
+                                                                                      Catch ex As Exception
+                                                                                          Chyba = ex
+                                                                                          Seznam.Close()
+                                                                                      End Try
+                                                                                  End Sub))
                                               End If
+                                              If Seznam IsNot Nothing AndAlso Seznam.Visible AndAlso Now > Konec Then Zprava = "timeout" : Seznam.Close()
                                           Next
                                       End Sub
                 Tick.Start()
@@ -55,6 +68,7 @@ Public Class ManagerProduktyTests
                 Tick.Stop()
             End Using
         End Using
+        If Chyba IsNot Nothing Then Throw New Exception("Krok", Chyba)
         Assert.Null(Zprava)
         Assert.NotNull(Seznam)
         Assert.True(Seznam.IsDisposed)
