@@ -35,22 +35,22 @@ Public Class ManagerProduktyTests
     ''' basket) and hands the product list that opens to Krok; returns what Add returned. A message
     ''' box on the way fails the test.
     ''' </summary>
-    Private Shared Function PridatSkupinu(Skupina As Integer, Zakaznik As Integer, Krok As Action(Of IxleZa.Manager.frmListProducts)) As Integer
+    Private Shared Function PridatSkupinu(Of T As Form)(Skupina As Integer, Zakaznik As Integer, Rozhrani As Core.Settings.User.ConatactCenter.EProductListInterface, Krok As Action(Of T)) As Integer
         Dim Vysledek As Integer
-        Dim Seznam As IxleZa.Manager.frmListProducts = Nothing
+        Dim Seznam As T = Nothing
         Dim Zprava As String = Nothing
         Dim Chyba As Exception = Nothing
         Dim Konec = Now.AddSeconds(30)
         Using F As New Form
-            Dim K As New IxleZa.Manager.AX_Manager_Kosik With {.IDPartner = Zakaznik, .IsInitialized = True}
+            Dim K As New IxleZa.Manager.AX_Manager_Kosik With {.IDPartner = Zakaznik, .IsInitialized = True, .ProductListInterface = Rozhrani}
             F.Controls.Add(K)
             F.Show()
             Using Tick As New Timer With {.Interval = 100}
                 AddHandler Tick.Tick, Sub()
                                           For Each m As Form In Application.OpenForms.Cast(Of Form).ToList()
                                               If m.GetType().Name.Contains("MessageBox") AndAlso m.Visible Then Zprava = m.Text : m.Close()
-                                              If Seznam Is Nothing AndAlso TypeOf m Is IxleZa.Manager.frmListProducts AndAlso m.Visible Then
-                                                  Seznam = DirectCast(m, IxleZa.Manager.frmListProducts)
+                                              If Seznam Is Nothing AndAlso TypeOf m Is T AndAlso m.Visible Then
+                                                  Seznam = DirectCast(m, T)
                                                   m.BeginInvoke(New MethodInvoker(Sub()
                                                                                       Try
                                                                                           Krok(Seznam)
@@ -88,7 +88,7 @@ Public Class ManagerProduktyTests
         Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, " & Jina & ", N'TEST016EP3')")
         Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel) VALUES (N'Test 016E A', 0, 1)")
         Dim Radky As Integer() = Nothing
-        Dim Id = PridatSkupinu(Skupina, Zakaznik,
+        Dim Id = PridatSkupinu(Of IxleZa.Manager.frmListProducts)(Skupina, Zakaznik, Core.Settings.User.ConatactCenter.EProductListInterface.Compact,
                                Sub(Seznam)
                                    Dim Grd = Find(Of UltraGrid)(Seznam, "Grd")
                                    Radky = Grd.Rows.Cast(Of UltraGridRow).Select(Function(r) CInt(r.Cells("IDPodprodukt").Value)).ToArray
@@ -108,7 +108,27 @@ Public Class ManagerProduktyTests
         Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016EK')")
         Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, " & Skupina & ", N'TEST016EP4')")
         Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel) VALUES (N'Test 016E B', 0, 1)")
-        Assert.Equal(-1, PridatSkupinu(Skupina, Zakaznik, Sub(Seznam) Seznam.Close()))
+        Assert.Equal(-1, PridatSkupinu(Of IxleZa.Manager.frmListProducts)(Skupina, Zakaznik, Core.Settings.User.ConatactCenter.EProductListInterface.Compact, Sub(Seznam) Seznam.Close()))
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Kosik WHERE ID_Zakaznik=@ID", Zakaznik)))
+    End Sub
+
+    ''' <summary>
+    ''' With the classic interface the basket opens the product card choice (GetPodProdukt) instead;
+    ''' OK takes the chosen product.
+    ''' </summary>
+    <Fact>
+    Public Sub ClassicInterfaceTakesTheProductChosenOnTheCard()
+        Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016EC')")
+        Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, Priorita) VALUES (2, " & Skupina & ", N'TEST016EP5', 5)")
+        Dim Zvoleny = Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, Priorita) VALUES (2, " & Skupina & ", N'TEST016EP6', 1)")
+        Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel) VALUES (N'Test 016E C', 0, 1)")
+        Dim Id = PridatSkupinu(Of IxleZa.Manager.GetPodProdukt)(Skupina, Zakaznik, Core.Settings.User.ConatactCenter.EProductListInterface.Classic,
+                               Sub(Seznam)
+                                   Dim Grd = Find(Of UltraGrid)(Seznam, "Grd")
+                                   Grd.Selected.Rows.Clear()
+                                   Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("IDPodprodukt").Value) = Zvoleny).Selected = True
+                                   Find(Of Button)(Seznam, "BtnOK").PerformClick()
+                               End Sub)
+        Assert.Equal(Zvoleny, CInt(Value("SELECT ID_Produkt FROM SKLAD_Kosik WHERE ID=@ID", Id)))
     End Sub
 End Class
