@@ -169,7 +169,7 @@ Partial Public Class Frm_Akce
 
                 ' The full EDI button is shown only when the supplier's EDI login for the current
                 ' centre supports full EDI.
-                If REDILoginData.SupportFullEdi Then
+                If REDILoginData.FullEdi Then
                     btnFullEdi.Visible = True
                 Else
                     btnFullEdi.Visible = False

@@ -20,7 +20,7 @@ Partial Public Class Frm_Akce
             ' Gives "dd.MM.yyyy HH:mm:00" with hours and minutes padded to two digits, so 9 and 7
             ' become "09:07:00".
             DatumRezervace =
-                Format(DateSerial(Year(dtRezervace.Value), Month(dtRezervace.Value), Day(dtRezervace.Value)),
+                Format(DateSerial(Year(dtRezervace.Value), Month(dtRezervace.Value), DateAndTime.Day(dtRezervace.Value)),
                        "dd.MM.yyyy") & " " & Format(nmRezervaceHodiny.Value, "#00") & ":" & Format(nmRezervaceMinuty.Value, "#00") & ":00"
 
             ' The VAT rate depends on both the product and the partner, so the same product can

@@ -302,7 +302,7 @@ Partial Public Class Frm_Akce
 
         ' The RS model applies VAT once to the net total. Other models multiply the unit price
         ' with VAT, as the field holds it, by the quantity.
-        Select Case Core.Config.Global.Localization.CountryOptions.O().DocumentsCountryModel
+        Select Case Core.NETCore.Localization.CountryOptions.O().DocumentsCountryModel
             Case Core.Config.Global.Enums.CountryModel.RS
                 ' cena MJ po sleve s DPH
                 nmeCenaPoSleve_ZaMJ_DPH.Value = nmeCenaPoSleve_ZaMJ.Value * (1 + (iDPHSazba / 100))

@@ -7,9 +7,9 @@ Partial Public Class Frm_Akce
 
     Private Sub btnParagon_Click(sender As Object, e As EventArgs) Handles btnParagon.Click
         If Zpracovano Then
-            UI.MsgboxTranslated("Položka je již zpracována. Nelze ji pracovat znovu.", MsgBoxStyle.Information)
+            Ixleza.Controls.UI.MsgboxTranslated("Položka je již zpracována. Nelze ji pracovat znovu.", MsgBoxStyle.Information)
         ElseIf nmVydat.Value = 0 Then
-            UI.MsgboxTranslated("Položka není nastavena k výdeji. Položku nelze vydat.", MsgBoxStyle.Information)
+            Ixleza.Controls.UI.MsgboxTranslated("Položka není nastavena k výdeji. Položku nelze vydat.", MsgBoxStyle.Information)
         Else
             Ulozit()
             Dim b As New BasketFinisher(iIDPartner, iIDPartner, -1, Me.ParentForm, True)
@@ -23,7 +23,7 @@ Partial Public Class Frm_Akce
                 Me.Close()
             ElseIf bi.Count > 1 Then
                 'zde se otazeme zda vydat jednotlive produkty nebo vsechny produkty
-                Select Case UI.MsgboxTranslated("Košík obsahuje více položek. Přejete si vydat všechny položky v košíku?", MsgBoxStyle.YesNoCancel)
+                Select Case Ixleza.Controls.UI.MsgboxTranslated("Košík obsahuje více položek. Přejete si vydat všechny položky v košíku?", MsgBoxStyle.YesNoCancel)
                     Case MsgBoxResult.Yes
                         Me.DialogResult = System.Windows.Forms.DialogResult.Yes
                         Me.Close()
@@ -36,7 +36,7 @@ Partial Public Class Frm_Akce
 
             Else
                 'v kosiku neni nic, co je mozne prodat
-                UI.MsgboxTranslated("Košík neobsahuje položky které je možné ihned prodat.", MsgBoxStyle.Information)
+                Ixleza.Controls.UI.MsgboxTranslated("Košík neobsahuje položky které je možné ihned prodat.", MsgBoxStyle.Information)
 
             End If
         End If

@@ -99,6 +99,8 @@ Public Class ExchangeRates
         ProNakupniCenik = BuyPriceCalculation
         ' Nakupni kurz objednavky dodavateli ze seznamu produktu kontaktniho centra (016).
         Nakup = BuyPriceCalculation
+        ' Kurz polozky kosiku kontaktniho centra (016 Frm_Akce), jako kurz prodejni ceny.
+        ERM_ManualOrFP = SellPriceCalculation
     End Enum
 
     ''' <summary>

@@ -14,5 +14,7 @@ Public Enum TypKarty
     ''' <summary>Karta skupiny (022 Karta_Skupiny) a karta sluzby (022 Karta_Sluzba).</summary>
     Skupina = Produkt
     Sluzba = 2
+    ''' <summary>Skladova karta (zbozi), jak ji jmenuje editor polozky kosiku (016 Frm_Akce).</summary>
+    Sklad = Produkt
 End Enum
 End Namespace
