@@ -97,6 +97,10 @@ Public Class ExchangeRates
         Orderes = Order
         PurchasePrice = BuyPriceCalculation
         ProNakupniCenik = BuyPriceCalculation
+        ' Nakupni kurz objednavky dodavateli ze seznamu produktu kontaktniho centra (016).
+        Nakup = BuyPriceCalculation
+        ' Kurz polozky kosiku kontaktniho centra (016 Frm_Akce), jako kurz prodejni ceny.
+        ERM_ManualOrFP = SellPriceCalculation
     End Enum
 
     ''' <summary>
