@@ -945,6 +945,8 @@ Public Class IFormMainBar
         NextDays = LastDay
         ' Automaticke objednavky (053 frmAutomateOrders): aktualni rok.
         AktualniRok = ThisYear
+        ' Porovnavac produktu (022 frmAdvancedComparator): dnesni den.
+        CurrentDate = LastDay
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

@@ -102,4 +102,6 @@ Public Enum SearchOptions
     NoSearch = StartWith
     ''' <summary>IOS (008 frmIOS): hledani behem psani, jako StartWith.</summary>
     Live = StartWith
+    ''' <summary>Porovnavac produktu (022 frmAdvancedComparator): hledani od zacatku, jako StartWith.</summary>
+    Begin = StartWith
 End Enum

@@ -4,6 +4,7 @@ Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win.UltraWinToolbars
 Imports System.Math
 Imports Core.NETCore
+Imports Core.NETCore.Database
 Imports Core.NETCore.UserInterface
 Imports Core.NETCore.Produkty
 

@@ -3,7 +3,7 @@
 Namespace Infragistics.Win.UltraWinGrid
 
     Public Class UltraGridGroup
-        Friend ReadOnly Band As UltraGridBand
+        Friend Band As UltraGridBand
         Private _Hidden As Boolean
         Friend Sub New(band As UltraGridBand, key As String, caption As String)
             Me.Band = band : Me.Key = key
@@ -12,7 +12,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub New(key As String)
             Me.Key = key
         End Sub
-        Public ReadOnly Property Key As String
+        ''' <summary>A group without a key yet; it joins a band through the band's Groups.Add.</summary>
+        Public Sub New()
+        End Sub
+        Public Property Key As String
         Public ReadOnly Property Header As New BandHeader
         Public Property CellAppearance As New Appearance
         Public Property Width As Integer
@@ -43,6 +46,11 @@ Namespace Infragistics.Win.UltraWinGrid
             MyBase.Add(g)
             Return g
         End Function
+        ''' <summary>Adds a group made by its caller to this band.</summary>
+        Public Overloads Sub Add(group As UltraGridGroup)
+            group.Band = Band
+            MyBase.Add(group)
+        End Sub
         Public Function Exists(key As String) As Boolean
             Return Me.Any(Function(g) String.Equals(g.Key, key, StringComparison.OrdinalIgnoreCase))
         End Function
