@@ -102,10 +102,22 @@ Public Class Rewriter
     End Function
 
     Public Function Ident(name As String, Optional quoted As Boolean = False) As String
-        Dim lower = name.ToLowerInvariant()
+        Dim lower = Fit(name.ToLowerInvariant())
         If Not lower.StartsWith("@") AndAlso Not lower.StartsWith("#") AndAlso Not Res.Spellings.ContainsKey(lower) Then Res.Spellings(lower) = name
         If Regex.IsMatch(lower, "^[a-z_][a-z0-9_]*$") AndAlso Not PgOnlyReserved.Contains(lower) AndAlso Not (quoted AndAlso PgReserved.Contains(lower)) Then Return lower
         Return """" & lower.Replace("""", """""") & """"
+    End Function
+
+    ''' <summary>
+    ''' A name longer than PostgreSQL keeps (63 bytes; SQL Server keeps 128): its first 50 characters
+    ''' and a hash of the whole, so that two long names that start alike stay apart.
+    ''' </summary>
+    Private Shared Function Fit(lower As String) As String
+        If Encoding.UTF8.GetByteCount(lower) <= 63 OrElse lower.StartsWith("@") Then Return lower
+        Using h = Security.Cryptography.MD5.Create()
+            Dim b = h.ComputeHash(Encoding.UTF8.GetBytes(lower))
+            Return lower.Substring(0, 50) & "_" & BitConverter.ToString(b, 0, 6).Replace("-", "").ToLowerInvariant()
+        End Using
     End Function
 
     Private Shared Function IsTemp(t As Token) As Boolean
@@ -548,7 +560,7 @@ Public Class Rewriter
                     ElseIf Tok(i + 1).Text = "." AndAlso Tok(i + 2).Is_("dbo") AndAlso Tok(i + 3).Text = "." Then
                         i += 2 : Continue While
                     ElseIf Regex.IsMatch(t.Text, "^[A-Za-z_][A-Za-z0-9_$]*$") AndAlso Not PgOnlyReserved.Contains(t.Text) Then
-                        Dim lower = t.Text.ToLowerInvariant()
+                        Dim lower = Fit(t.Text.ToLowerInvariant())
                         If Not PgReserved.Contains(lower) AndAlso Not Res.Spellings.ContainsKey(lower) Then Res.Spellings(lower) = t.Text
                         emit(lower)
                     Else
