@@ -32,8 +32,8 @@ Public Class ProduktyAdvCompTests
     End Function
 
     ''' <summary>A product group (level 1) with its brand.</summary>
-    Private Shared Function Skupina(Kod As String) As Integer
-        Return CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, TecDoc_BrandName) VALUES ('" & Kod & "', 1, 'T022H Znacka'); SELECT SCOPE_IDENTITY()"))
+    Private Shared Function Skupina(Kod As String, Optional Znacka As String = "T022H Znacka") As Integer
+        Return CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, TecDoc_BrandName) VALUES ('" & Kod & "', 1, '" & Znacka & "'); SELECT SCOPE_IDENTITY()"))
     End Function
 
     ''' <summary>A supplier's product (level 2) in the group, its purchase price and its counter price.</summary>
@@ -121,6 +121,22 @@ Public Class ProduktyAdvCompTests
             ' No counter price of the second supplier: no margin.
             Assert.Equal(DBNull.Value, Row.Cells("Marze_Pultova_" & Druhy).Value)
             Assert.DoesNotContain(Grid.Rows.Cast(Of UltraGridRow), Function(r) CStr(r.Cells("Kod_Skupiny").Value) = "T022H3")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AdvComp_BrandFilterKeepsGroupsOfTheChosenBrand()
+        Dim Dodavatel = Partner("T022H Znackovy", "T22Z", False)
+        Produkt(Skupina("T022H4", "T022H Znacka A"), Dodavatel, 10, 12)
+        Produkt(Skupina("T022H5", "T022H Znacka B"), Dodavatel, 10, 12)
+        Using F As New IxleZa.Produkty.frmAdvancedComparator With {.ModuleKey = "ADVCOMP"}
+            F.Show()
+            Find(Of CheckBox)(F, "chkOmezitZnacku").Checked = True
+            ' The brands offered are those of the product groups.
+            Dim Znacky = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboZnacka")
+            Znacky.Value = Znacky.Items.Cast(Of Infragistics.Win.ValueListItem).Single(Function(i) i.DisplayText = "T022H Znacka B").DataValue
+            Dim Grid = Porovnat(F, Dodavatel, {}, {})
+            Assert.Equal("T022H5", CStr(Grid.Rows.Cast(Of UltraGridRow).Single().Cells("Kod_Skupiny").Value))
         End Using
     End Sub
 
