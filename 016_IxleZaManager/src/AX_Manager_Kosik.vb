@@ -9,6 +9,7 @@ Public Class AX_Manager_Kosik
     Public Event OnCloseBasket()
 
     Private WithEvents Seznam As New ctlKosik With {.Dock = DockStyle.Fill}
+    Private WithEvents btnUzavrit As New Button With {.Name = "btnUzavrit", .Text = "Uzavřít košík", .Dock = DockStyle.Top}
 
     Public Property IDObjednatel As Integer = -1
     Public Property IDPrijemce As Integer = -1
@@ -29,6 +30,7 @@ Public Class AX_Manager_Kosik
 
     Public Sub New()
         Controls.Add(Seznam)
+        Controls.Add(btnUzavrit)
     End Sub
 
     ''' <summary>
@@ -39,8 +41,8 @@ Public Class AX_Manager_Kosik
                         ByVal CenaPultova As Double, ByVal CenaProdejni As Double, ByVal Rabat As Double) As Integer
         If Not IsInitialized OrElse IDProdukt <= 0 Then Return -1
         Using cn = Core.NETCore.Database.Connection, cm As New SqlClient.SqlCommand(
-            "INSERT INTO SKLAD_Kosik (ID_Produkt, ID_Zakaznik, ID_Uzivatel, ID_Stredisko, ID_Sklad, ID_Akce, Datum, Mnozstvi_Pozadavek, Cena_MJ_Pult, Cena_MJ, Rabat_Zakladni, Rabat_Dodatecny, IS_Deleted) " &
-            "SELECT ID, @Zakaznik, @Uzivatel, @Stredisko, @Sklad, @Akce, getdate(), @Mnozstvi, @Pult, @Prodejni, @Rabat, 0, 0 FROM SKLAD_Produkty WHERE ID=@Produkt; SELECT SCOPE_IDENTITY()", cn)
+            "INSERT INTO SKLAD_Kosik (ID_Produkt, ID_Zakaznik, ID_Uzivatel, ID_Stredisko, ID_Sklad, ID_Akce, Datum, Mnozstvi_Pozadavek, Cena_MJ_Pult, Cena_MJ, Rabat_Zakladni, Rabat_Dodatecny, IS_Deleted, ID_Stav, ID_Mena) " &
+            "SELECT ID, @Zakaznik, @Uzivatel, @Stredisko, @Sklad, @Akce, getdate(), @Mnozstvi, @Pult, @Prodejni, @Rabat, 0, 0, 1, @Mena FROM SKLAD_Produkty WHERE ID=@Produkt; SELECT SCOPE_IDENTITY()", cn)
             With Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
                 cm.Parameters.AddWithValue("@Stredisko", .IDStredisko)
                 cm.Parameters.AddWithValue("@Sklad", IIf(IDSklad > 0, IDSklad, .IDSklad))
@@ -49,6 +51,7 @@ Public Class AX_Manager_Kosik
             cm.Parameters.AddWithValue("@Zakaznik", IDPartner)
             cm.Parameters.AddWithValue("@Uzivatel", Core.CurrentConnection.mdCurrent.User.ID)
             cm.Parameters.AddWithValue("@Akce", IDAkce)
+            cm.Parameters.AddWithValue("@Mena", Core.NETCore.Partneri.Partner.IDCurrency(IDPartner))
             cm.Parameters.AddWithValue("@Mnozstvi", IIf(Mnozstvi > 0, Mnozstvi, 1))
             cm.Parameters.AddWithValue("@Pult", IIf(PevnaCena, CenaPultova, 0))
             cm.Parameters.AddWithValue("@Prodejni", IIf(PevnaCena, CenaProdejni, 0))
@@ -63,6 +66,19 @@ Public Class AX_Manager_Kosik
     Public Sub Nacist(Optional ByVal DnyNazpet As Integer = 0, Optional ByVal Datum As String = "", Optional ByVal ShowDeleted As Boolean = False)
         If Not IsInitialized Then Return
         Seznam.Nacist(DnyNazpet, Datum, ShowDeleted)
+    End Sub
+
+    ''' <summary>
+    ''' Uzavre kosik zakaznika: BasketFinisher s dialogem frmFinishBasket (vsechny polozky kosiku), po
+    ''' uzavreni nacte seznam znovu a ohlasi OnCloseBasket.
+    ''' </summary>
+    Private Sub btnUzavrit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUzavrit.Click
+        If Not IsInitialized OrElse IDPartner <= 0 Then Return
+        Dim Finisher As New BasketFinisher(IDPartner, If(IDPrijemce > 0, IDPrijemce, IDPartner), IDDoprava, TryCast(FindForm(), Ixleza.Controls.IForm), True)
+        If Finisher.CloseBasket(New List(Of Integer)) Then
+            Nacist(0, "", False)
+            RaiseEvent OnCloseBasket()
+        End If
     End Sub
 
 End Class

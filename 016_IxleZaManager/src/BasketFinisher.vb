@@ -124,7 +124,7 @@ Public Class BasketFinisher
             .PredExpedicePrinter = "",
             .PredExpediceKopie = 1,
             .NabizetDialogSluzeb = False,
-            .NabizetProformaDL = Settings.User.UserInterface.ShowProformaDLDialog(CurrentConnection.mdCurrent.User.ID),
+            .NabizetProformaDL = Core.Settings.User.UserInterface.ShowProformaDLDialog(CurrentConnection.mdCurrent.User.ID),
             .OrderType = DruhObjednavky.Standard,
             .DatumRealizace = Now,
             .SeparatedDocument = False,
@@ -397,7 +397,7 @@ Public Class BasketFinisher
             Dim PartnerData = Partner.PartnerInfo(Me.iIDPartner, iIDPartnerCurrency)
             Dim PrijemceData = Partner.PartnerInfo(iIDPrijemce, iIDPartnerCurrency)
 
-            Dim odpoved = Core.Objednavky.ObjednavkyVykryti.OrderCreate_EShop(Me.iIDPartner, Me.iIDPrijemce, Me.iIDDoprava, iIDCurrentPartnerCurrency, sCurrentCurrencyShortcut,
+            Dim odpoved = Core.NETCore.Objednavky.ObjednavkyVykryti.OrderCreate_EShop(Me.iIDPartner, Me.iIDPrijemce, Me.iIDDoprava, iIDCurrentPartnerCurrency, sCurrentCurrencyShortcut,
                                                                          iIDPartnerCurrency, sParnerCurrencyShortcut, ptPartnerPaymentType, "", PartnerData.NazevFirmy,
                                                                          PartnerData.Adresa_Ulice, PartnerData.Adresa_Mesto, PartnerData.Adesa_PSC, PartnerData.Adresa_Stat,
                                                                          PartnerData.nums_ICO, PartnerData.nums_DIC, PartnerData.kontakt_Telefon, PrijemceData.NazevFirmy,
@@ -964,7 +964,7 @@ Public Class BasketFinisher
 
         ' The DUZP is Now when CurrentDayAsDateOfSupply is on. Otherwise it is Now for a Paragon
         ' and the Vydejka date for an invoice.
-        Dim dtDUZP As DateTime = Now
+        Dim dtDUZP As Date = Now
         If Config.Global.Documents.Output.O.CurrentDayAsDateOfSupply = False Then
             If DruhDokladu = Doklady.Vydane.Enums.Druhy.Paragon Then
                 dtDUZP = Now

@@ -633,7 +633,7 @@ Public Class frmFinishBasket
     ''' </summary>
     Private Sub CboDokument_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboDokument.ValueChanged
         Try
-            Dim oPrintSetting As Core.Setting.Structures.PrintDocumentSetting
+            Dim oPrintSetting As Core.[Shared].Setting.Structures.PrintDocumentSetting
             oPrintSetting = Core.Setting.SettingForPrint.DocumentSetting(CType(Me.CboDokument.SelectedItem.DataValue, Integer))
             Me.nm_Kopie.Value = oPrintSetting.Copies
             Set_Printer(oPrintSetting.Printer)

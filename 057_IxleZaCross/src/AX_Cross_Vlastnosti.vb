@@ -7,6 +7,8 @@ Public Class AX_Cross_Vlastnosti
     Public Enum crs_TypKarty
         crs_VlastniCislo = 1
         crs_CisloVyrobce = 2
+        ''' <summary>Karta produktu (vlastni cislo), jak ji otevira okno obrazku produktu (016 Obrazek).</summary>
+        Produkt = crs_VlastniCislo
     End Enum
     Dim iTypKarty As crs_TypKarty = crs_TypKarty.crs_CisloVyrobce
 

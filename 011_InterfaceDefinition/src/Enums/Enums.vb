@@ -104,6 +104,8 @@ Namespace Enums
         DL = 5
         Bez = 0
         OnLine_Uhrada = 6
+        ''' <summary>Platba v hotovosti (016 BasketFinisher).</summary>
+        Hotove = Hotovost
     End Enum
 
     Public Enum DruhObjednavky
@@ -126,6 +128,9 @@ Namespace Enums
         Programovani = 130
         ''' <summary>Bezna objednavka pro prijem zbozi (053 frmAutomateOrders, automaticke objednavky dodavatelum).</summary>
         PrijemZbozi = Bezna
+        ''' <summary>Bezna objednavka, jak ji jmenuje uzavreni kosiku (016 BasketFinisher, frmFinishBasket: vychozi druh, nenastaveno).</summary>
+        Standard = Bezna
+        NeroSet = Bezna
     End Enum
 
     ''' <summary>

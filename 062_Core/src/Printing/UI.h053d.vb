@@ -4,6 +4,8 @@ Partial Module UI
     Public Enum PrintedDocumentType
         Order = 1
         Objednavka = Order
+        ''' <summary>Prikaz k expedici objednavky (016 BasketFinisher).</summary>
+        Obj_Expedice = 290
     End Enum
 
     ''' <summary>

@@ -59,5 +59,12 @@ Public Class SettingForObjednavky
         End Get
     End Property
 
+    ''' <summary>Objednavky s individualnim rezimem jen z e-shopu: uzavreni kosiku kontaktniho centra kosik nerozdeluje (SET_ID 100016290).</summary>
+    Public Shared ReadOnly Property CustomOrderOnlyOnEshop() As Boolean
+        Get
+            Return Val(Hodnota(100016290)) = 1
+        End Get
+    End Property
+
 End Class
 End Namespace

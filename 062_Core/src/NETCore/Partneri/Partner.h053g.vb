@@ -10,6 +10,7 @@ Partial Public Class Partner
         Matersky_doklad = 0
         Dodaci_list = 1
         DodaciList = Dodaci_list
+        Doklad = Matersky_doklad
     End Enum
 
     Public Class TypFakturaceInfo

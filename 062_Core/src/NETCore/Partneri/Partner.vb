@@ -725,6 +725,9 @@ Public Class Partner
         Standard = 0
         Individual = 1
         Profile = 2
+        ' Jak je jmenuje uzavreni kosiku (016): bez rezimu objednavek.
+        Disabled = Standard
+        None = Standard
     End Enum
 
     ''' <summary>Skupiny tiskopisu, pro ktere ma partner vychozi sestavu (sloupce DefaultReport_*).</summary>

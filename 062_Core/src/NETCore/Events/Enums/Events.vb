@@ -95,5 +95,8 @@ Public Enum Events
     ''' <summary>Realizace objednavek (053 FrmVydejObjednavekInfo): prikaz k expedici vytvoren, vytisten.</summary>
     ExpedicniPrikaz_Vytvoren = 220
     ExpedicniPrikaz_Tisk_Provedeno = 221
+    ''' <summary>Uzavreni kosiku (016 BasketFinisher): objednavka s polozkami k vydeji, kosik predan k expedici.</summary>
+    NE_TV_UD2 = 290
+    WH_BASKET_EXPEDICE = 291
 End Enum
 End Namespace

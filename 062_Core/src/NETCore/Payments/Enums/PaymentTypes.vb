@@ -29,5 +29,7 @@ Public Enum PaymentTypes
     ' Jak je jmenuje realizace objednavek (053 FrmVydejObjednavekInfo).
     Prevodni_prikaz = BankTransfer
     Platba_v_hotovosti = Cash
+    ' Jak je jmenuje uzavreni kosiku (016 frmFinishBasket).
+    Bank = BankTransfer
 End Enum
 End Namespace

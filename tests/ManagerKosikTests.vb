@@ -1,0 +1,130 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Core.Login.Enums
+
+''' <summary>
+''' 016 Manager on the SQL Server stand-in: closing the contact centre's basket (AX_Manager_Kosik's
+''' close button, BasketFinisher with its dialog frmFinishBasket).
+''' </summary>
+<Collection("Start")>
+Public Class ManagerKosikTests
+    Implements IDisposable
+
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+    Private Const Ours = " IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016F%')"
+
+    Public Sub New(Fixture As StartFixture)
+        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
+        Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka IN (SELECT ID FROM OBJEDNAVKY WHERE ID_Kontakt" & Ours & ")")
+        Value("DELETE FROM OBJEDNAVKY WHERE ID_Kontakt" & Ours)
+        Value("DELETE FROM SKLAD_Kosik WHERE ID_Zakaznik" & Ours)
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'TEST016F%'")
+        Value("DELETE FROM PRINT_Report WHERE Nazev=N'Test 016F'")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016F%'")
+    End Sub
+
+    Private Shared Function Insert(Sql As String) As Integer
+        Return CInt(Value(Sql & "; SELECT SCOPE_IDENTITY()"))
+    End Function
+
+    ''' <summary>A customer in the home currency with a branch, and the basket the contact centre hosts for them.</summary>
+    Private Shared Function Kosik(Form As Form, ByRef Produkt As Integer) As IxleZa.Manager.AX_Manager_Kosik
+        Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016FG')")
+        Produkt = Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, " & Skupina & ", N'TEST016FP')")
+        Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel, ID_Mena) VALUES (N'Test 016F', 0, 1, " & Core.NETCore.WorldRegions.Currency.Currency.ID & ")")
+        Dim Pobocka = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, ID_Centraly) VALUES (N'Test 016F pobočka', 1, " & Zakaznik & ")")
+        Value("INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex) VALUES (601, N'Test 016F', 0)")
+        Dim K As New IxleZa.Manager.AX_Manager_Kosik With {.IDPartner = Zakaznik, .IDPrijemce = Pobocka, .Dock = DockStyle.Fill}
+        Form.Controls.Add(K)
+        Form.Show()
+        K.IsInitialized = True
+        Return K
+    End Function
+
+    ''' <summary>
+    ''' Clicks the basket's close button; Act gets the close dialog (frmFinishBasket) when it shows.
+    ''' Returns the text of any message box shown meanwhile (answered with OK).
+    ''' </summary>
+    Private Shared Function Zavrit(K As IxleZa.Manager.AX_Manager_Kosik, Act As Action(Of Form)) As String
+        Dim Zpravy As String = "", Chyba As Exception = Nothing
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList
+                                          If f.GetType.Name = "MessageBoxForm" Then
+                                              Zpravy &= String.Join(" ", f.GetType.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(String)).Select(Function(p) p.GetValue(f)))
+                                              f.DialogResult = DialogResult.OK
+                                          ElseIf TypeOf f Is IxleZa.Manager.frmFinishBasket Then
+                                              Try
+                                                  Act(f)
+                                              Catch ex As Exception
+                                                  Chyba = ex
+                                                  f.DialogResult = DialogResult.Cancel
+                                              End Try
+                                          End If
+                                      Next
+                                  End Sub
+            Tick.Start()
+            Find(Of Button)(K, "btnUzavrit").PerformClick()
+            Tick.Stop()
+        End Using
+        If Chyba IsNot Nothing Then Throw Chyba
+        Return Zpravy
+    End Function
+
+    ''' <summary>
+    ''' The basket closed into an order: the dialog lists the customer's row, "Objednávka" makes a
+    ''' customer order for the chosen branch with the row's product and quantity, and the basket row
+    ''' is marked ordered (state 2) with that order, so the basket list no longer shows it.
+    ''' </summary>
+    <Fact>
+    Public Sub BasketClosesIntoAnOrder()
+        Using F As New Form
+            Dim Produkt As Integer
+            Dim K = Kosik(F, Produkt)
+            Dim Radek = K.Add(Produkt, 3, 0, 0, True, 120, 100, 0)
+            Dim Polozek As Integer = -1, Zavreno As Boolean
+            AddHandler K.OnCloseBasket, Sub() Zavreno = True
+            Dim Zpravy = Zavrit(K, Sub(d)
+                                       Polozek = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(d, "lstItems").Items.Count
+                                       Find(Of Button)(d, "btnObjednavka").PerformClick()
+                                   End Sub)
+            Assert.Equal("", Zpravy)
+            Assert.Equal(1, Polozek)
+            Assert.True(Zavreno)
+            Assert.Equal(2, CInt(Value("SELECT ID_Stav FROM SKLAD_Kosik WHERE ID=@ID", Radek)))
+            Dim Objednavka = CInt(Value("SELECT ID_Objednavka FROM SKLAD_Kosik WHERE ID=@ID", Radek))
+            Assert.Equal(CInt(Value("SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy=N'Test 016F pobočka'")), CInt(Value("SELECT ID_Prijemce FROM OBJEDNAVKY WHERE ID=@ID", Objednavka)))
+            Assert.Equal(Produkt, CInt(Value("SELECT ID_Produkt FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)))
+            Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A basket row in another currency than the customer's stops the close before the dialog: the
+    ''' user is told, no order is made and the row stays open.
+    ''' </summary>
+    <Fact>
+    Public Sub BasketInAnotherCurrencyIsNotClosed()
+        Using F As New Form
+            Dim Produkt As Integer
+            Dim K = Kosik(F, Produkt)
+            Dim Radek = K.Add(Produkt, 1, 0, 0, False, 0, 0, 0)
+            Value("UPDATE SKLAD_Kosik SET ID_Mena=-5 WHERE ID=@ID", Radek)
+            Dim Dialog As Boolean
+            Dim Zpravy = Zavrit(K, Sub(d)
+                                       Dialog = True
+                                       d.DialogResult = DialogResult.Cancel
+                                   End Sub)
+            Assert.Contains("stejné měně", Zpravy)
+            Assert.False(Dialog)
+            Assert.Equal(1, CInt(Value("SELECT ID_Stav FROM SKLAD_Kosik WHERE ID=@ID", Radek)))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM OBJEDNAVKY WHERE ID_Kontakt" & Ours)))
+        End Using
+    End Sub
+End Class
