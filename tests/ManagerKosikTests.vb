@@ -10,16 +10,20 @@ Imports Core.Login.Enums
 Public Class ManagerKosikTests
     Implements IDisposable
 
+    ' The program runs in Czech: the dialog's designer writes its dates as the Czech culture does.
+    Private ReadOnly Kultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
     Private Const Ours = " IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016F%')"
 
     Public Sub New(Fixture As StartFixture)
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
         Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
         Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Threading.Thread.CurrentThread.CurrentCulture = Kultura
         Ixleza.Controls.TSaver.ActiveLanguage = Language
         Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka IN (SELECT ID FROM OBJEDNAVKY WHERE ID_Kontakt" & Ours & ")")
         Value("DELETE FROM OBJEDNAVKY WHERE ID_Kontakt" & Ours)
@@ -52,14 +56,24 @@ Public Class ManagerKosikTests
     ''' Returns the text of any message box shown meanwhile (answered with OK).
     ''' </summary>
     Private Shared Function Zavrit(K As IxleZa.Manager.AX_Manager_Kosik, Act As Action(Of Form)) As String
-        Dim Zpravy As String = "", Chyba As Exception = Nothing
+        Dim Zpravy As String = "", Chyba As Exception = Nothing, Pokusu As Integer
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
                                       For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList
                                           If f.GetType.Name = "MessageBoxForm" Then
                                               Zpravy &= String.Join(" ", f.GetType.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(String)).Select(Function(p) p.GetValue(f)))
                                               f.DialogResult = DialogResult.OK
+                                          ElseIf f.Modal AndAlso TypeOf f IsNot IxleZa.Manager.frmFinishBasket Then
+                                              Zpravy &= f.GetType.Name & ": " & f.Text & " " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text))
+                                              f.DialogResult = DialogResult.Cancel
                                           ElseIf TypeOf f Is IxleZa.Manager.frmFinishBasket Then
+                                              Pokusu += 1
+                                              If Pokusu > 1 Then
+                                                  ' Act left the dialog open: it is cancelled and the test fails.
+                                                  If Chyba Is Nothing Then Chyba = New Exception("frmFinishBasket stayed open")
+                                                  f.DialogResult = DialogResult.Cancel
+                                                  Continue For
+                                              End If
                                               Try
                                                   Act(f)
                                               Catch ex As Exception
@@ -87,7 +101,9 @@ Public Class ManagerKosikTests
         Using F As New Form
             Dim Produkt As Integer
             Dim K = Kosik(F, Produkt)
+            ' A row to order for the customer (the order quantity), as the product list puts it in.
             Dim Radek = K.Add(Produkt, 3, 0, 0, True, 120, 100, 0)
+            Value("UPDATE SKLAD_Kosik SET Mnozstvi_Objednavka=Mnozstvi_Pozadavek, Mnozstvi_Pozadavek=0 WHERE ID=@ID", Radek)
             Dim Polozek As Integer = -1, Zavreno As Boolean
             AddHandler K.OnCloseBasket, Sub() Zavreno = True
             Dim Zpravy = Zavrit(K, Sub(d)
@@ -99,7 +115,7 @@ Public Class ManagerKosikTests
             Assert.True(Zavreno)
             Assert.Equal(2, CInt(Value("SELECT ID_Stav FROM SKLAD_Kosik WHERE ID=@ID", Radek)))
             Dim Objednavka = CInt(Value("SELECT ID_Objednavka FROM SKLAD_Kosik WHERE ID=@ID", Radek))
-            Assert.Equal(CInt(Value("SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy=N'Test 016F pobočka'")), CInt(Value("SELECT ID_Prijemce FROM OBJEDNAVKY WHERE ID=@ID", Objednavka)))
+            Assert.Equal(K.IDPrijemce, CInt(Value("SELECT ID_Prijemce FROM OBJEDNAVKY WHERE ID=@ID", Objednavka)))
             Assert.Equal(Produkt, CInt(Value("SELECT ID_Produkt FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)))
             Assert.Equal(3.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", Objednavka)))
         End Using
@@ -125,6 +141,34 @@ Public Class ManagerKosikTests
             Assert.False(Dialog)
             Assert.Equal(1, CInt(Value("SELECT ID_Stav FROM SKLAD_Kosik WHERE ID=@ID", Radek)))
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM OBJEDNAVKY WHERE ID_Kontakt" & Ours)))
+        End Using
+    End Sub
+    ''' <summary>
+    ''' The basket overview's "unprocessed baskets" (FrmPrehledNezpracov) counts each customer's open
+    ''' basket items: a closed (state 2) or deleted item is not counted.
+    ''' </summary>
+    <Fact>
+    Public Sub OverviewCountsTheOpenBasketItems()
+        Using F As New Form
+            Dim Produkt As Integer
+            Dim K = Kosik(F, Produkt)
+            K.Add(Produkt, 1, 0, 0, False, 0, 0, 0)
+            K.Add(Produkt, 2, 0, 0, False, 0, 0, 0)
+            Value("UPDATE SKLAD_Kosik SET ID_Stav=2 WHERE ID=@ID", K.Add(Produkt, 1, 0, 0, False, 0, 0, 0))
+            Value("UPDATE SKLAD_Kosik SET IS_Deleted=1 WHERE ID=@ID", K.Add(Produkt, 1, 0, 0, False, 0, 0, 0))
+            Dim Prehled As New IxleZa.Manager.AX_Manager_Kosik_Prehled
+            F.Controls.Add(Prehled)
+            Dim Menu = CType(Prehled.GetType.GetProperty("mn_Nezpracovane", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Prehled), MenuItem)
+            Menu.PerformClick()
+            Dim Okno = Application.OpenForms.OfType(Of IxleZa.Manager.FrmPrehledNezpracov).Single
+            Try
+                Dim Rows = Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(Okno, "Grd").Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow)
+                Dim Radek = Rows.Single(Function(r) CInt(r.Cells("ID").Value) = K.IDPartner)
+                Assert.Equal(2, CInt(Radek.Cells("Polozek").Value))
+                Assert.Equal("Test 016F", Radek.Cells("Zakaznik").Value & "")
+            Finally
+                Okno.Close()
+            End Try
         End Using
     End Sub
 End Class
