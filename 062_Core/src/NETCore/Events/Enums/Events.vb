@@ -97,5 +97,8 @@ Public Enum Events
     ExpedicniPrikaz_Tisk_Provedeno = 221
     ''' <summary>Cenova akce ulozena (022 frmAkce).</summary>
     userACTION_OK_Akce_Produkty = 250
+    ''' <summary>Uzavreni kosiku (016 BasketFinisher): objednavka s polozkami k vydeji, kosik predan k expedici.</summary>
+    NE_TV_UD2 = 290
+    WH_BASKET_EXPEDICE = 291
 End Enum
 End Namespace
