@@ -52,7 +52,7 @@ Public Class AX_Prijem_Polozky
     ''' <summary>Nacte polozky dokladu do gridu a vrati jejich pocet.</summary>
     Public Function Nacist() As Integer
         Dim cm As New SqlClient.SqlCommand("SELECT DOKLADY_Polozky.ID, DOKLADY_Polozky.ID_Produkt, SKLAD_Produkty.Kod_Zbozi AS Kod, DOKLADY_Polozky.Cizi_Kod, DOKLADY_Polozky.Cizi_Nazev, " &
-                                           "DOKLADY_Polozky.Mnozstvi_Prijem AS Mnozstvi, DOKLADY_Polozky.Cena_MJ_PoSleve, DOKLADY_Polozky.Cena_Celkem_PoSleve, DOKLADY_Polozky.Poznamka " &
+                                           "DOKLADY_Polozky.Mnozstvi_Prijem AS Mnozstvi, DOKLADY_Polozky.Cena_MJ_PoSleve, DOKLADY_Polozky.Cena_Celkem_PoSleve, DOKLADY_Polozky.Poznamka, isnull(DOKLADY_Polozky.ID_Typ,1) AS ID_Typ " &
                                            "FROM DOKLADY_Polozky LEFT OUTER JOIN SKLAD_Produkty ON DOKLADY_Polozky.ID_Produkt = SKLAD_Produkty.ID " &
                                            "WHERE DOKLADY_Polozky.ID_Doklad = @ID ORDER BY DOKLADY_Polozky.ID", Core.NETCore.Database.Connection)
         cm.Parameters.AddWithValue("@ID", iIDDoklad)
@@ -61,6 +61,23 @@ Public Class AX_Prijem_Polozky
 
     Private Sub PoZmene()
         RaiseEvent OnEdit(Nacist())
+    End Sub
+
+    ''' <summary>
+    ''' Dvojklik na polozku (nebo Enter) ji otevre v editoru jejiho typu (DOKLADY_Polozky.ID_Typ):
+    ''' zbozi v Polozka_Zbozi s udaji dokladu. Po ulozeni (OK, Opakovat) se polozky znovu nactou.
+    ''' </summary>
+    Private Sub Grd_OnEdit() Handles Grd.OnEdit
+        Dim ID As Integer = Grd.SelectedID
+        If ID < 1 Then Exit Sub
+        Select Case Grd.SelectedID("ID_Typ")
+            Case Core.NETCore.Doklady.Vydane.Enums.TypPolozky.Zbozi
+                Using frm As New Polozka_Zbozi(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, False, iJeZahranicni, iJeBezDPH, False, iJeDobropis,
+                                               iTypZobrazeni, False, "", False, -1, False, 0, iExRateDivide)
+                    If frm.ShowDialog() = DialogResult.Cancel Then Exit Sub
+                End Using
+                PoZmene()
+        End Select
     End Sub
 
     ''' <summary>Polozky z objednavek dodavatele (ImportObjednavek).</summary>

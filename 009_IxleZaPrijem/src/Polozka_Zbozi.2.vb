@@ -115,7 +115,7 @@ Partial Public Class Polozka_Zbozi
             GetSerNumInfo()
             GetMOCInfo(True)
         Catch ex As Exception
-            UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
             Database.Close(dr, cmd)
         End Try

@@ -66,32 +66,32 @@ Partial Public Class Polozka_Zbozi
 
                 SQL = SQL & "Mnozstvi_Prijem=" & NETCore.Database.cSQLnum(Math.Abs(nmeMnozstvi.Value)) & ", "
                 SQL = SQL & "Cena_MJ_Pult=" & NETCore.Database.cSQLnum(0) & ", "
-                SQL = SQL & "Cena_MJ=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value), UI.RoundDigits) & ", "
+                SQL = SQL & "Cena_MJ=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value), RoundDigits) & ", "
                 SQL = SQL & "Cena_MJ_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ_Cizi.Value)) & ", "
-                SQL = SQL & "Cena_Celkem=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem.Value), UI.RoundDigits) & ", "
+                SQL = SQL & "Cena_Celkem=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem.Value), RoundDigits) & ", "
                 SQL = SQL & "Cena_Celkem_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem_Cizi.Value)) & ", "
 
                 ' The discount percentage keeps its entered sign in both branches.
                 SQL = SQL & "Sleva_Procenta=" & NETCore.Database.cSQLnum(nm_Sleva_Procenta.Value) & ", "
-                SQL = SQL & "Sleva_Castka=" & NETCore.Database.cSQLnum(Math.Abs(nm_Sleva_Castka.Value), UI.RoundDigits) & ", "
+                SQL = SQL & "Sleva_Castka=" & NETCore.Database.cSQLnum(Math.Abs(nm_Sleva_Castka.Value), RoundDigits) & ", "
                 SQL = SQL & "Sleva_Castka_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nm_Sleva_Castka_Cizi.Value)) & ", "
 
-                SQL = SQL & "Cena_MJ_PoSleve=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ_PoSleve.Value), UI.RoundDigits) & ", "
+                SQL = SQL & "Cena_MJ_PoSleve=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ_PoSleve.Value), RoundDigits) & ", "
                 SQL = SQL & "Cena_MJ_PoSleve_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ_PoSleve_Cizi.Value)) & ", "
-                SQL = SQL & "Cena_Celkem_PoSleve=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_PoSleve.Value), UI.RoundDigits) & ", "
+                SQL = SQL & "Cena_Celkem_PoSleve=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_PoSleve.Value), RoundDigits) & ", "
                 SQL = SQL & "Cena_Celkem_PoSleve_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_PoSleve_Cizi.Value)) & ", "
                 ' Purchase unit price is the discounted unit price plus extra costs per unit,
                 ' since division binds before addition. Example: 100 + 50 / 10 = 105. This relies
                 ' on a non-zero quantity.
-                SQL = SQL & "Cena_MJ_Nakupni=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ_PoSleve.Value) + Math.Abs(nmPriplatky.Value) / Math.Abs(nmeMnozstvi.Value), UI.RoundDigits) & ", "
+                SQL = SQL & "Cena_MJ_Nakupni=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ_PoSleve.Value) + Math.Abs(nmPriplatky.Value) / Math.Abs(nmeMnozstvi.Value), RoundDigits) & ", "
                 ' VAT per unit is gross minus net after discount, divided by quantity. Example:
                 ' (1210 - 1000) / 10 = 21. Unlike the prices, the VAT values in this branch are
                 ' not passed through Math.Abs.
-                SQL = SQL & "Cena_MJ_DPH=" & NETCore.Database.cSQLnum((nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value) / nmeMnozstvi.Value, UI.RoundDigits) & ", "
-                SQL = SQL & "Cena_Celkem_DPH=" & NETCore.Database.cSQLnum(nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value, UI.RoundDigits) & ", "
+                SQL = SQL & "Cena_MJ_DPH=" & NETCore.Database.cSQLnum((nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value) / nmeMnozstvi.Value, RoundDigits) & ", "
+                SQL = SQL & "Cena_Celkem_DPH=" & NETCore.Database.cSQLnum(nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value, RoundDigits) & ", "
                 SQL = SQL & "Cena_Celkem_DPH_Cizi=" & NETCore.Database.cSQLnum(nm_Cena_PoSleve_SDPH_Cizi.Value - nm_Cena_PoSleve_Cizi.Value) & ", "
-                SQL = SQL & "Cena_Naklady=" & NETCore.Database.cSQLnum(Math.Abs(nmPriplatky.Value), UI.RoundDigits) & ", "
-                SQL = SQL & "Cena_Naklady_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nmPriplatkyCizi.Value), UI.RoundDigits) & ", "
+                SQL = SQL & "Cena_Naklady=" & NETCore.Database.cSQLnum(Math.Abs(nmPriplatky.Value), RoundDigits) & ", "
+                SQL = SQL & "Cena_Naklady_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nmPriplatkyCizi.Value), RoundDigits) & ", "
 
             ElseIf Me.optMinusem.Checked Then
 
@@ -113,8 +113,8 @@ Partial Public Class Polozka_Zbozi
                 SQL = SQL & "Cena_MJ_DPH=" & NETCore.Database.cSQLnum(Math.Abs((nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value) / nmeMnozstvi.Value) * (-1), 2) & ", "
                 SQL = SQL & "Cena_Celkem_DPH=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value) * (-1), 2) & ", "
                 SQL = SQL & "Cena_Celkem_DPH_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH_Cizi.Value - nm_Cena_PoSleve_Cizi.Value) * (-1)) & ", "
-                SQL = SQL & "Cena_Naklady=" & NETCore.Database.cSQLnum(Math.Abs(nmPriplatky.Value) * (-1), UI.RoundDigits) & ", "
-                SQL = SQL & "Cena_Naklady_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nmPriplatkyCizi.Value) * (-1), UI.RoundDigits) & ", "
+                SQL = SQL & "Cena_Naklady=" & NETCore.Database.cSQLnum(Math.Abs(nmPriplatky.Value) * (-1), RoundDigits) & ", "
+                SQL = SQL & "Cena_Naklady_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nmPriplatkyCizi.Value) * (-1), RoundDigits) & ", "
 
             End If
 

@@ -423,14 +423,14 @@ Partial Public Class Polozka_Zbozi
         If CtlProductGroup1.IDSkupina > 0 Then
             iZarazeniSkupiny = Produkty.Skupina.Zarazeni(CtlProductGroup1.IDSkupina)
 
-            lblSkupina.Text = iZarazeniSkupiny.TextPSkupina()
-            lblPodskupina.Text = iZarazeniSkupiny.TextPPodskupina()
+            lblSkupina.Text = iZarazeniSkupiny.TextPSkupina
+            lblPodskupina.Text = iZarazeniSkupiny.TextPPodskupina
             lblSortiment.Text = iZarazeniSkupiny.TextSortiment
             btnZmenitZarazeni.Enabled = True
         Else
             iZarazeniSkupiny = Nothing
-            lblSkupina.Text = iZarazeniSkupiny.TextPSkupina()
-            lblPodskupina.Text = iZarazeniSkupiny.TextPPodskupina()
+            lblSkupina.Text = iZarazeniSkupiny.TextPSkupina
+            lblPodskupina.Text = iZarazeniSkupiny.TextPPodskupina
             lblSortiment.Text = iZarazeniSkupiny.TextSortiment
             btnZmenitZarazeni.Enabled = False
         End If

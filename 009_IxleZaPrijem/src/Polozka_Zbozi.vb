@@ -1,6 +1,7 @@
 Imports Core.NETCore
 Imports Core.NETCore.Register
 Imports Core.NETCore.Doklady.Prijate
+Imports Core.NETCore.Doklady.Prijate.Enums
 Imports Core.NETCore.Login
 Imports Core.NETCore.Ciselniky
 Imports System.ComponentModel

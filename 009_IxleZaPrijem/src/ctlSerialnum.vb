@@ -13,7 +13,7 @@ Public Class ctlSerialNum
         InitializeComponent()
 
         ' The find bar is set up to search on the Cislo and Datum columns.
-        AxFindBar1.Init_FindBar("Cislo:" & Translations.Translator.LocalizedString(1478), "Cislo", "Datum:" & Translations.Translator.LocalizedString(1475), "Datum")
+        AxFindBar1.Init_FindBar("Cislo:" & Translator.LocalizedString(1478), "Cislo", "Datum:" & Translator.LocalizedString(1475), "Datum")
 
         ' Add any initialization after the InitializeComponent() call.
 
@@ -122,7 +122,7 @@ Public Class ctlSerialNum
 
         ' Column 0 is ID and column 1 is Cislo, matching the order of the SELECT in Nacist.
         e.Layout.Bands(0).Columns(0).Hidden = True
-        e.Layout.Bands(0).Columns(1).Header.Caption = Translations.Translator.LocalizedString(1155)
+        e.Layout.Bands(0).Columns(1).Header.Caption = Translator.LocalizedString(1155)
     End Sub
     Private Sub Grd_InitializeLogicalPrintPage(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.CancelableLogicalPrintPageEventArgs) Handles Grd.InitializeLogicalPrintPage
     End Sub
@@ -156,13 +156,13 @@ Public Class ctlSerialNum
     End Sub
     Private Sub Add()
         If iReadOnly = True Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translations.Translator.LocalizedString(1156), MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1156), MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
         ' Adding needs a supplier ID of at least 1. Edit and Delete do not check it.
         If iIDDodavatel < 1 Then
 
-            Ixleza.Controls.UI.MsgboxTranslated(Translations.Translator.LocalizedString(1157), MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1157), MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
         Dim frmTMP As New Add_SerNum(Database.NewID("DOKLADY_Polozky_Sernum"), iIDPolozka, iIDProdukt, iIDSkupina, iIDDoklad, True)
@@ -176,12 +176,12 @@ Public Class ctlSerialNum
     End Sub
     Private Sub AddBarCode()
         If iReadOnly = True Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translations.Translator.LocalizedString(1156), MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1156), MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
         If iIDDodavatel < 1 Then
 
-            Ixleza.Controls.UI.MsgboxTranslated(Translations.Translator.LocalizedString(1157), MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1157), MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
         ' A new ID is taken from the database each time the dialog opens, even if the dialog is
@@ -199,12 +199,12 @@ Public Class ctlSerialNum
     End Sub
     Private Sub AddGenerate()
         If iReadOnly = True Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translations.Translator.LocalizedString(1156), MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1156), MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
         If iIDDodavatel < 1 Then
 
-            Ixleza.Controls.UI.MsgboxTranslated(Translations.Translator.LocalizedString(1157), MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1157), MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
         Dim frmTMP As New frmSerialNumsGenerator(iIDPolozka, iIDProdukt, iIDSkupina, iIDDoklad, iIDDodavatel)
@@ -218,7 +218,7 @@ Public Class ctlSerialNum
         ' Only the first selected row is opened, keyed by its hidden ID.
         If Grd.Selected.Rows.Count = 0 Then Exit Sub
         If iReadOnly = True Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translations.Translator.LocalizedString(1156), MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1156), MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
 
@@ -237,11 +237,11 @@ Public Class ctlSerialNum
     Private Sub Delete()
         If Grd.Selected.Rows.Count = 0 Then Exit Sub
         If iReadOnly = True Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translations.Translator.LocalizedString(1156), MsgBoxStyle.Information, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1156), MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
 
-        If Ixleza.Controls.UI.MsgboxTranslated(Translations.Translator.LocalizedString(1158), MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
+        If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1158), MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
         ' Every selected row is deleted by its ID, then the grid is reloaded once.
         For i As Integer = 0 To Grd.Selected.Rows.Count - 1
             Database.DeleteRecord("DOKLADY_Polozky_Sernum", Grd.Selected.Rows(i).Cells("ID").Value, False, "")

@@ -1337,3 +1337,13 @@ Namespace Infragistics.Win.UltraWinToolTip
         End Sub
     End Class
 End Namespace
+
+Namespace Infragistics.Win.UltraActivityIndicator
+    ''' <summary>Direction in which the marquee runs (UltraActivityIndicator.MarqueeAnimationStyle).</summary>
+    Public Enum MarqueeAnimationStyle
+        Continuous = 0
+        Left = 1
+        Right = 2
+        BounceBack = 3
+    End Enum
+End Namespace

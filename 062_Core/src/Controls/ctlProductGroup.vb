@@ -113,5 +113,9 @@ Public Class ctlProductGroup
         TxtKod.Text = ""
         LblNazev.Text = ""
         RaiseEvent OnIDCahnge(-1)
+        RaiseEvent OnClear()
     End Sub
+
+    ''' <summary>Vyber skupiny byl zrusen (Delete).</summary>
+    Public Event OnClear()
 End Class

@@ -115,7 +115,7 @@ Public Class Skupinove
     End Function
 
     ''' <summary>Referencni cena podle pravidla IDRule (-1 vychozi); pravidlo s procentem ji o nej upravi.</summary>
-    Public Shared Function GetRCPrice(ByVal IDProdukt As Integer, ByVal IDSklad As Integer, ByVal IDRule As Integer, ByVal PodlePravidla As Boolean, ByVal Level As Core.[Shared].NETCore.Ceny.Enums.RefferencePriceLevel) As Double
+    Public Shared Function GetRCPrice(ByVal IDProdukt As Integer, ByVal IDSklad As Integer, ByVal IDRule As Integer, ByVal PodlePravidla As Boolean, Optional ByVal Level As Core.[Shared].NETCore.Ceny.Enums.RefferencePriceLevel = Core.[Shared].NETCore.Ceny.Enums.RefferencePriceLevel.SystemDefault) As Double
         Dim Cena As Double = GetRCPrice(IDProdukt, IDSklad, Level)
         If Not PodlePravidla OrElse IDRule < 1 Then Return Cena
         Dim cm As New SqlCommand("SELECT RulePercent FROM SKLAD_Produkty_Cena_RCRules WHERE ID=@ID", Database.Connection)

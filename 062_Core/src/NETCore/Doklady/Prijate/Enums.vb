@@ -67,6 +67,9 @@ Namespace NETCore.Doklady.Prijate.Enums
     S_polozkami = Doklady
     SkupinyAPolozky = Doklady
     NeaplikovatMarzi = Doklady
+    ' Jak je jmenuje editor polozky zbozi prijateho dokladu (009 Polozka_Zbozi).
+    Knihy = Doklady
+    Mnozstvi_MJ_Cena_MJ_Cena_Celkem = Vse
 End Enum
 
     ''' <summary>Jak se prijaty doklad otevre (PCLDoklady.Open): normalne, nebo se v okne dodaciho
