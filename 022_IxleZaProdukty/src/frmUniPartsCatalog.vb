@@ -174,8 +174,8 @@ Public Class frmUniPartsCatalog
 
             With .Bands(0)
                 ' IDProdukt comes from the query but is not in the designer band, so it is hidden
-                ' here.
-                .Columns("IDProdukt").Hidden = True
+                ' here, once the query's table is bound.
+                If .Columns.Exists("IDProdukt") Then .Columns("IDProdukt").Hidden = True
 
                 With .Columns("Cislo")
                     .Width = 100

@@ -365,7 +365,7 @@ Public Class IxleZaGrid
     Public Property HoldSelection As Boolean = True
     ''' <summary>Načítání je pozastaveno; LoadData nic nenačte.</summary>
     Public Property IsSuspended As Boolean = False
-    ''' <summary>Po načtení jsou sloupce dat jen pro čtení.</summary>
+    ''' <summary>Po načtení jsou sloupce mřížky pro uživatele jen pro čtení.</summary>
     Public Property SetDataReadOnly As Boolean = True
     Public Property ProgressIndicator As ProgressIndicatorType = ProgressIndicatorType.Standard
 
@@ -654,11 +654,10 @@ Public Class IxleZaGrid
         iDataSet = ds
         ' InitializeRow, raised while binding, may still fill the rows' display columns.
         Me.SetDataBinding(ds, ds.Tables(0).TableName)
+        ' Jen pro uzivatele: kod formulare smi radky dal plnit (022 frmUniPartsCatalog doplni ceny).
         If SetDataReadOnly Then
-            For Each t As DataTable In ds.Tables
-                For Each c As DataColumn In t.Columns
-                    c.ReadOnly = True
-                Next
+            For Each c As DataGridViewColumn In Me.Columns
+                c.ReadOnly = True
             Next
         End If
         RefreshSummaries()

@@ -79,6 +79,20 @@ Public Class Produkt
     ''' <summary>Vybrane produkty skupin (jeden na skupinu), pro dotaz na ceny.</summary>
     Public Class PriorizedProducts
         Inherits List(Of Integer)
+        Private ReadOnly iSkupiny As New Dictionary(Of Integer, Integer)
+        ''' <summary>Prida produkt IDProdukt vybrany pro skupinu IDSkupina.</summary>
+        Public Overloads Sub Add(ByVal IDSkupina As Integer, ByVal IDProdukt As Integer)
+            MyBase.Add(IDProdukt)
+            iSkupiny(IDSkupina) = IDProdukt
+        End Sub
+        ''' <summary>Produkt vybrany pro skupinu IDSkupina; skupina bez produktu vrati IDProdukt -1.</summary>
+        Public ReadOnly Property ItemByIDSkupina(ByVal IDSkupina As Integer) As PriorizedProduct
+            Get
+                Dim p As Integer = -1
+                If Not iSkupiny.TryGetValue(IDSkupina, p) Then p = -1
+                Return New PriorizedProduct With {.IDSkupina = IDSkupina, .IDProdukt = p}
+            End Get
+        End Property
         Public ReadOnly Property ToCollection As Collection
             Get
                 Dim c As New Collection
@@ -90,6 +104,12 @@ Public Class Produkt
         End Property
     End Class
 
+    ''' <summary>Produkt IDProdukt vybrany pro skupinu IDSkupina (PriorizedProducts.ItemByIDSkupina).</summary>
+    Public Class PriorizedProduct
+        Public Property IDSkupina As Integer = -1
+        Public Property IDProdukt As Integer = -1
+    End Class
+
     ''' <summary>Ke kazde skupine produkt s nejvetsi zasobou na skladu IDSklad, jinak prvni produkt skupiny.</summary>
     Public Shared Function GetPriorizedProducts2(ByVal IDSkupiny As List(Of Integer), ByVal IDSklad As Integer) As PriorizedProducts
         Dim r As New PriorizedProducts
@@ -99,7 +119,7 @@ Public Class Produkt
                 cm.Parameters.AddWithValue("@S", IDSklad)
                 cm.Parameters.AddWithValue("@G", G)
                 Dim v = cm.ExecuteScalar
-                If v IsNot Nothing AndAlso Not IsDBNull(v) Then r.Add(CInt(v))
+                If v IsNot Nothing AndAlso Not IsDBNull(v) Then r.Add(G, CInt(v))
             Finally
                 Database.Close(cm)
             End Try

@@ -66,5 +66,7 @@ Public Enum EventsPrivate
     EventOnNewWearhousePositionAdded = 102
     ''' <summary>Obecny zaznam do protokolu udalosti (008 stazeni dat dodavatele, frmDodavatelSelection).</summary>
     Obecna = 200
+    ''' <summary>Zmena partnera, se kterym uzivatel pracuje (hlavicka katalogu 022 frmUniPartsCatalog).</summary>
+    AktualizeHeader = 240
 End Enum
 End Namespace
