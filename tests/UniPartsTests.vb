@@ -80,6 +80,14 @@ Public Class UniPartsTests
             Assert.Equal(4.0, CDbl(Radek.Cells("Sklad2").Value))
             Assert.Equal(7.0, CDbl(Radek.Cells("Sklad3").Value))
             Assert.Equal(Hodne, CInt(Radek.Cells("IDProdukt").Value))
+            ' The PC tool (checked at the start) hides the selling prices, the counter prices stay.
+            Dim Sloupce = Find(Of UltraGrid)(F, "IxleZaGrid1").DisplayLayout.Bands(0).Columns
+            Assert.False(Sloupce("PC").Hidden)
+            Dim Lista = DirectCast(F.GetType.GetField("_IToolbar1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+            GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Lista, {Lista.Tools("PC")})
+            Assert.True(Sloupce("PC").Hidden)
+            Assert.True(Sloupce("PC_DPH").Hidden)
+            Assert.False(Sloupce("MOC").Hidden)
         End Using
     End Sub
 
