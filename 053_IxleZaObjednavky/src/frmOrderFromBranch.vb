@@ -559,7 +559,7 @@ Public Class frmOrderFromBranch
                 ' printed either through the configured virtual printer or on the branch's server
                 ' printer, using the copies and settings of the configured report.
                 If Strediska.Stredisko.TiskMeziPobObj(IDStrediskoOdberatele) Then
-                    Dim PrintDoc As Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(Strediska.Stredisko.TiskMeziPobObj_IDReport(IDStrediskoOdberatele))
+                    Dim PrintDoc As [Shared].Setting.Structures.PrintDocumentSetting = Setting.SettingForPrint.DocumentSetting(Strediska.Stredisko.TiskMeziPobObj_IDReport(IDStrediskoOdberatele))
 
                     If Strediska.Stredisko.TiskMeziPobObj_TiskPresVS(IDStrediskoOdberatele) Then
                         Core.Printing.Print.PrintOnVirtualPrinter(Strediska.Stredisko.TiskMeziPobObj_IDReport(IDStrediskoOdberatele), OrderItem.IDObjednavkaDodavatel, "", "", "", "", PrintDoc.Copies, Core.Printing.Enums.QryType.OBJEDNAVKY_Dodavatele_GID, Strediska.Stredisko.TiskMeziPobObj_VSName(IDStrediskoOdberatele))
