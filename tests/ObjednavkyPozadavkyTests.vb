@@ -120,6 +120,7 @@ Public Class ObjednavkyPozadavkyTests
         Assert.NotNull(Listed(C, IDPolozka))
 
         Dim Navrh As List(Of Double) = Nothing
+        Dim Chyba As Exception = Nothing
         Dim Seen As New HashSet(Of Form)
         Using Tick As New Timer With {.Interval = 150}
             AddHandler Tick.Tick, Sub()
@@ -128,12 +129,17 @@ Public Class ObjednavkyPozadavkyTests
                                       Seen.Add(d)
                                       If TypeOf d Is frmOrderFromBranch Then
                                           d.BeginInvoke(New MethodInvoker(Sub()
-                                                                              Dim Rows = Find(Of Core.IxleZaGrid)(d, "Grd").Rows.Cast(Of UltraGridRow).Where(Function(r) CInt(r.Cells("ID").Value) = IDPolozka).ToList
-                                                                              Navrh = Rows.Select(Function(r) CDbl(r.Cells("Objednat").Value)).OrderBy(Function(x) x).ToList
-                                                                              ' The whole 5 on one row, the other left out.
-                                                                              Rows(0).Cells("Objednat").Value = 5
-                                                                              Rows(1).Cells("Zpracovat").Value = 0
-                                                                              GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(Of Control)(d, "btnObjednat"), {EventArgs.Empty})
+                                                                              Try
+                                                                                  Dim Rows = Find(Of Core.IxleZaGrid)(d, "Grd").Rows.Cast(Of UltraGridRow).Where(Function(r) CInt(r.Cells("ID").Value) = IDPolozka).ToList
+                                                                                  Navrh = Rows.Select(Function(r) CDbl(r.Cells("Objednat").Value)).OrderBy(Function(x) x).ToList
+                                                                                  ' The whole 5 on one row, the other left out.
+                                                                                  Rows(0).Cells("Objednat").Value = 5
+                                                                                  Rows(1).Cells("Zpracovat").Value = 0
+                                                                                  GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(Of Control)(d, "btnObjednat"), {EventArgs.Empty})
+                                                                              Catch ex As Exception
+                                                                                  Chyba = ex
+                                                                                  d.DialogResult = DialogResult.Cancel
+                                                                              End Try
                                                                           End Sub))
                                       Else
                                           d.BeginInvoke(New MethodInvoker(Sub() d.DialogResult = DialogResult.OK))
@@ -143,6 +149,7 @@ Public Class ObjednavkyPozadavkyTests
             ClickTool(C, "ObjednatPobocka")
             Tick.Stop()
         End Using
+        Assert.Null(Chyba)
         ' One row per card of the branch; the proposal took 2 and 3.
         Assert.Equal({2.0, 3.0}, Navrh)
 
