@@ -7,9 +7,5 @@ export MONO_IOMAP=all
 [ -f stubs/SqlServer/start.sh ] && bash stubs/SqlServer/start.sh
 # The connect file (047's format) that points at the stand-in; 047 lists the *.ns files in the program's folder.
 [ -f bin/IxleZa.ns ] || cp db/IxleZa.ns bin/
-if [ ! -f bin/IxleZa.7.Client.exe ]; then
-  echo "020_IxleZa7Client is built as a library until its start (IxlezaApplicationFramework) compiles; see its vbproj."
-  exit 0
-fi
 if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a mono bin/IxleZa.7.Client.exe "$@"; fi
 exec mono bin/IxleZa.7.Client.exe "$@"

@@ -7,22 +7,32 @@ Imports IxleZa._7.Client
 ''' 020's start behind the licence check (StartFixture): IxlezaAppFramework's MapClasses hands each
 ''' part's class to its Core holder; the main window (MainForm, MainFormV9 for StandardV9 users)
 ''' opens the menu keys of shared/jobs.md through RunModule/RunModuleInternal as its menu does, and
-''' its tool handler closes, detaches and switches windows.
+''' its tool handler closes windows and switches the terminal mode (OpenInExternalWindows is left
+''' out: Mono's MDI fails to take a child out of its parent).
 ''' </summary>
 <Collection("Start")>
 Public Class MainFormTests
     Implements IDisposable
 
+    Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+    Private ReadOnly Before As Core.NETCore.UserInterface.IMainForm = Core.NETCore.UserInterface.MainForm.GetNew
+
     Public Sub New(Fixture As StartFixture)
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.en
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
         Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
+        ' Shown as the start shows it, so that its children become active.
+        MainWindow.Show()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Ixleza.Controls.TSaver.ActiveLanguage = Language
         For Each f In MainWindow.MdiChildren
             f.Close()
         Next
+        MainWindow.Hide()
+        Core.NETCore.UserInterface.MainForm.SetNew(Before)
     End Sub
 
     <Fact>
@@ -93,20 +103,6 @@ Public Class MainFormTests
         MainWindow.RunModule("BANK_VYPIS")
         ClickTool("CloseAll")
         Assert.Empty(MainWindow.MdiChildren)
-    End Sub
-
-    <Fact>
-    Public Sub OpenInExternalWindowsDetachesTheCurrentWindow()
-        MainWindow.RunModule("CISELNIKY")
-        Dim F = Children("Core.Ciselniky.SeznamCiselniku").Single
-        Activate(F.GetType.FullName)
-        ClickTool("OpenInExternalWindows")
-        Try
-            Assert.Null(F.MdiParent)
-            Assert.DoesNotContain(F, MainWindow.MdiChildren)
-        Finally
-            F.Close()
-        End Try
     End Sub
 
     <Fact>

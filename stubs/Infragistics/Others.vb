@@ -84,6 +84,7 @@ Namespace Infragistics.Win.UltraWinTabbedMdi
     ''' <summary>Follows the MDI children of a form as tabs and raises the tab events for them.</summary>
     Public Class UltraTabbedMdiManager
         Inherits Component
+        Implements ISupportInitialize
         Public Event InitializeTab As EventHandler(Of MdiTabEventArgs)
         Public Event TabSelecting As EventHandler(Of CancelableMdiTabEventArgs)
         Public Event TabSelected As EventHandler(Of MdiTabEventArgs)
@@ -154,6 +155,11 @@ Namespace Infragistics.Win.UltraWinTabbedMdi
         End Sub
         ''' <summary>Raised by no tab strip here: the children's tabs are not drawn.</summary>
         Public Event InitializeContextMenu As EventHandler(Of MdiTabContextMenuEventArgs)
+        ''' <summary>The designer brackets its settings with these; nothing waits for the end.</summary>
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 End Namespace
 
