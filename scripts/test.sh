@@ -18,13 +18,37 @@ runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.conso
 set +e
 log=$(mktemp)
 # The X server's number follows the port, so suites in several checkouts do not pick the same one.
-xvfb-run -a -n $((IXLEZA_SQL_PORT % 10000 + 100)) mono "$runner" bin/IxleZa.Tests.dll -noshadow -parallel none | tee "$log"
-rc=${PIPESTATUS[0]}
+xvfb-run -a -n $((IXLEZA_SQL_PORT % 10000 + 100)) mono "$runner" bin/IxleZa.Tests.dll -noshadow -parallel none >"$log" 2>&1 &
+xpid=$!
+tail -n +1 -f --pid=$xpid "$log" &
+# Under Mono the runner can crash or hang while it unloads after the run (fonts freed twice, its timer
+# thread); a minute after it has finished it is stopped.
+while kill -0 $xpid 2>/dev/null; do
+  if grep -q "Finished: " "$log"; then
+    for i in $(seq 60); do kill -0 $xpid 2>/dev/null || break; sleep 1; done
+    pkill -9 -P $xpid 2>/dev/null || true
+    break
+  fi
+  sleep 5
+done
+wait $xpid
+rc=$?
+sleep 1
 set -e
-line=$(grep -E "Total: [0-9]+" "$log" | tail -1)
-total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line")
-errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
-failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line")
-skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$line")
-echo "xunit: $((total - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"
+failed=$(grep -c "\[FAIL\]" "$log" || true)
+line=$(grep -E "Total: [0-9]+" "$log" | tail -1 || true)
+if [ -n "$line" ]; then
+  total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line")
+  errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
+  failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line")
+  skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$line")
+  echo "xunit: $((total - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"
+  rc=$((failed + errors > 0 ? 1 : 0))
+elif grep -q "Finished: " "$log"; then
+  echo "xunit: the run finished, $failed failed (the runner ended before its summary)"
+  rc=$((failed > 0 ? 1 : 0))
+else
+  echo "xunit: the run did not finish"
+  [ $rc -eq 0 ] && rc=1
+fi
 exit $rc
