@@ -201,8 +201,15 @@ Friend Module Dialogove
         Dim Hotove As New List(Of Form)
         Dim Texty As New List(Of String)
         Dim Chyba As Exception = Nothing
+        Dim Konec = Now.AddMinutes(2)
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
+                                      ' Never waits forever: windows still open after two minutes are cancelled and the run fails.
+                                      If Now > Konec Then
+                                          If Chyba Is Nothing Then Chyba = New TimeoutException("Windows still open after 2 minutes")
+                                          Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList.ForEach(Sub(x) x.DialogResult = DialogResult.Cancel)
+                                          Return
+                                      End If
                                       If Hotove.Count >= Kroky.Length Then Return
                                       Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not Hotove.Contains(x))
                                       If Dlg Is Nothing Then Return

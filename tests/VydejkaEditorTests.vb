@@ -68,18 +68,31 @@ Public Class VydejkaEditorTests
     End Sub
 
     ''' <summary>
-    ''' Runs Action; each modal window it opens is handled once: the partner list picks the partner
-    ''' (or is cancelled), the editor runs Editor, the goods dialog enters the next of Zbozi, a message
-    ''' box is noted and answered Yes. An editor shown without a modal loop is handled afterwards.
+    ''' Runs Action; each modal window it opens is handled once it is ready: the partner list, once its
+    ''' grid (loaded in the background) holds the partner, picks the partner (or is cancelled), the
+    ''' editor runs Editor, the goods dialog enters the next of Zbozi, a message box is noted and
+    ''' answered Yes. An editor shown without a modal loop is handled afterwards. A step that fails, or
+    ''' windows still open after two minutes, close the open windows and fail the test.
     ''' </summary>
     Private Sub Ridit(Action As Action)
         Dim Videno As New List(Of Form)
+        Dim Chyba As Exception = Nothing
+        Dim Konec = Now.AddMinutes(2)
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
-                                      Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not Videno.Contains(x))
-                                      If f Is Nothing Then Return
+                                      Dim Otevrene = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList
+                                      If Chyba Is Nothing AndAlso Now > Konec Then Chyba = New TimeoutException("Still open after 2 minutes: " & String.Join(", ", Otevrene.Select(Function(x) x.GetType.Name)))
+                                      If Chyba IsNot Nothing Then Otevrene.ForEach(Sub(x) x.DialogResult = DialogResult.Cancel) : Return
+                                      Dim f = Otevrene.LastOrDefault(Function(x) Not Videno.Contains(x))
+                                      If f Is Nothing OrElse Not Pripraveno(f) Then Return
                                       Videno.Add(f)
-                                      f.BeginInvoke(New MethodInvoker(Sub() Krok(f)))
+                                      f.BeginInvoke(New MethodInvoker(Sub()
+                                                                          Try
+                                                                              Krok(f)
+                                                                          Catch ex As Exception
+                                                                              Chyba = ex
+                                                                          End Try
+                                                                      End Sub))
                                   End Sub
             Tick.Start()
             Action()
@@ -88,13 +101,21 @@ Public Class VydejkaEditorTests
             Application.DoEvents()
             Tick.Stop()
         End Using
+        If Chyba IsNot Nothing Then Throw New Exception("A window failed or stayed open", Chyba)
     End Sub
+
+    ''' <summary>
+    ''' The partner list is ready once its background load has put the partner in the grid (a step
+    ''' run earlier can run inside that load's DoEvents, where the rows never come); others at once.
+    ''' </summary>
+    Private Function Pripraveno(f As Form) As Boolean
+        Return Not TypeOf f Is Ixleza.Partneri.UI_Seznam OrElse ZrusitSeznam OrElse Find(Of Core.IxleZaGrid)(f, "Grd").Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = Partner)
+    End Function
 
     Private Sub Krok(f As Form)
         If TypeOf f Is Ixleza.Partneri.UI_Seznam Then
             If ZrusitSeznam Then f.DialogResult = DialogResult.Cancel : Return
             Dim Grd = Find(Of Core.IxleZaGrid)(f, "Grd")
-            Cekej(Function() Grd.Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = Partner))
             Grd.Selected.Rows.Clear()
             Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = Partner).Selected = True
             Find(Of Button)(f, "BtnOK").PerformClick()
