@@ -205,14 +205,13 @@ Friend Module Dialogove
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
                                       ' Never waits forever: windows still open after two minutes are cancelled and the run fails.
-                                      If Now > Konec Then
+                                      If Prosle(Konec) Then
                                           If Chyba Is Nothing Then Chyba = New TimeoutException("Windows still open after 2 minutes")
-                                          Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList.ForEach(Sub(x) x.DialogResult = DialogResult.Cancel)
                                           Return
                                       End If
                                       If Hotove.Count >= Kroky.Length Then Return
                                       Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not Hotove.Contains(x))
-                                      If Dlg Is Nothing Then Return
+                                      If Dlg Is Nothing OrElse Not Pripraven(Dlg) Then Return
                                       Hotove.Add(Dlg)
                                       Dim Pole = Dlg.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String))
                                       Texty.Add(Dlg.Text & " " & String.Join(" ", Pole.Select(Function(x) CStr(x.GetValue(Dlg)))))
@@ -238,5 +237,22 @@ Friend Module Dialogove
 
     Public Function Odpoved(Vysledek As DialogResult) As Action(Of Form)
         Return Sub(Dlg) Dlg.DialogResult = Vysledek
+    End Function
+
+    ''' <summary>
+    ''' Whether a step may act on window f now. 046's partner list (UI_Seznam) loads its grid in the
+    ''' background and pumps messages before it fills it: a step run from a timer can run inside that
+    ''' pumping and wait for rows that cannot come until it returns. It is ready once its grid holds
+    ''' the rows; other windows at once.
+    ''' </summary>
+    Public Function Pripraven(f As Form) As Boolean
+        Return Not TypeOf f Is Ixleza.Partneri.UI_Seznam OrElse Find(Of Core.IxleZaGrid)(f, "Grd").DataSource IsNot Nothing
+    End Function
+
+    ''' <summary>Once Konec has passed, cancels the open modal windows (a test never waits forever) and gives True.</summary>
+    Public Function Prosle(Konec As Date) As Boolean
+        If Now <= Konec Then Return False
+        Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList.ForEach(Sub(x) x.DialogResult = DialogResult.Cancel)
+        Return True
     End Function
 End Module

@@ -64,7 +64,6 @@ Public Class ObchodniPripadyTests
             Dialogy(Sub() Nastroj(Find(Of Pripady)(F, "Pripady1"), "Add"),
                     Sub(Partneri)
                         Dim Grid = Find(Of UltraGrid)(Partneri, "Grd")
-                        Cekej(Function() Grid.Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = Zakaznik))
                         Grid.Selected.Rows.Clear()
                         Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = Zakaznik).Selected = True
                         Klik(Find(Of Control)(Partneri, "BtnOK"))

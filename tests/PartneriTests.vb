@@ -66,13 +66,19 @@ Public Class PartneriTests
         Return Grid.Rows.Cast(Of UltraGridRow).Where(Function(r) Equals(CStr(r.Cells(Column).Value & ""), CStr(Value))).ToList
     End Function
 
-    ''' <summary>Runs Action; each modal window that opens meanwhile is handed once to Handle.</summary>
+    ''' <summary>
+    ''' Runs Action; each modal window that opens meanwhile is handed once to Handle, once it is ready
+    ''' (Pripraven); windows still open after two minutes are cancelled and the test fails.
+    ''' </summary>
     Private Shared Sub Dialogs(Action As Action, Handle As Action(Of Form))
         Dim Seen As New Dictionary(Of Form, Date)
+        Dim Till = Now.AddMinutes(2), Late = False
         Using Tick As New Timer With {.Interval = 150}
             AddHandler Tick.Tick, Sub()
                                       Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
                                       If f Is Nothing Then Return
+                                      If Prosle(Till) Then Late = True : Return
+                                      If Not Pripraven(f) Then Return
                                       If Not Seen.ContainsKey(f) Then
                                           Seen(f) = Now
                                           f.BeginInvoke(New MethodInvoker(Sub() Handle(f)))
@@ -85,6 +91,7 @@ Public Class PartneriTests
             Action()
             Tick.Stop()
         End Using
+        Assert.False(Late, "Windows still open after 2 minutes")
     End Sub
 
     ''' <summary>Pumps messages until the grid shows a row whose Column holds Value (an async load).</summary>
@@ -268,7 +275,7 @@ Public Class PartneriTests
                         If TypeOf d Is UI_Seznam Then
                             ' The partner is picked from the list first.
                             Dim g = Find(Of Core.IxleZaGrid)(d, "Grd")
-                            Dim Pick = WaitRow(g, "ID", P)
+                            Dim Pick = Rows(g, "ID", P).Single
                             g.Selected.Rows.Clear()
                             Pick.Selected = True
                             Find(Of Button)(d, "BtnOK").PerformClick()

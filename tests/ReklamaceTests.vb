@@ -81,20 +81,22 @@ Public Class ReklamaceTests
 
     ''' <summary>
     ''' Runs Action while a timer plays the dialogs it opens: each step runs once, in order, on the
-    ''' topmost visible form when that form is of the step's kind; message boxes are answered Yes
-    ''' and counted in Messages.
+    ''' topmost visible form when that form is of the step's kind and ready (Pripraven); message boxes
+    ''' are answered Yes and counted in Messages; windows still open after two minutes are cancelled.
     ''' </summary>
     Private Shared Sub Playing(Steps As List(Of KeyValuePair(Of Type, Action(Of Form))), Messages As List(Of String), Action As Action, Done As Func(Of Boolean))
         Dim Known = GetType(Seznam_Reklamace).Assembly
+        Dim Konec = Now.AddMinutes(2)
         Using Tick As New Timer With {.Interval = 200}
             AddHandler Tick.Tick, Sub()
                                       Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Visible)
                                       If f Is Nothing Then Return
+                                      If Prosle(Konec) Then Messages.Add("Windows still open after 2 minutes") : Konec = Date.MaxValue : Return
                                       If f.Modal AndAlso f.GetType.Assembly IsNot Known AndAlso f.GetType IsNot GetType(Ixleza.Partneri.UI_Seznam) Then
                                           Dim fi = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                           Messages.Add(f.Text & ": " & If(fi Is Nothing, "", CStr(fi.GetValue(f)).Substring(0, Math.Min(300, CStr(fi.GetValue(f)).Length))) & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                                           f.DialogResult = DialogResult.Yes
-                                      ElseIf Steps.Count > 0 AndAlso Steps(0).Key Is f.GetType Then
+                                      ElseIf Steps.Count > 0 AndAlso Steps(0).Key Is f.GetType AndAlso Pripraven(f) Then
                                           Dim s = Steps(0)
                                           Steps.RemoveAt(0)
                                           ' Run from the message loop, not inside this tick, so the dialogs it opens are played too.
@@ -124,14 +126,11 @@ Public Class ReklamaceTests
         Return New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) Action(DirectCast(f, T)))
     End Function
 
-    ''' <summary>The partner picker (046's list): waits for the partner's row, selects it, OK.</summary>
+    ''' <summary>The partner picker (046's list, played once loaded): the partner's row selected, OK.</summary>
     Private Function VybratPartnera() As KeyValuePair(Of Type, Action(Of Form))
         Dim ID = Partner
         Return KStep(Of Ixleza.Partneri.UI_Seznam)(Sub(f)
                                                       Dim Grid = Find(Of UltraGrid)(f, "Grd")
-                                                      ' The list loads in the background and selects its first row when done.
-                                                      Dim Bar = Toolbar(f)
-                                                      WaitFor(Function() Bar.Enabled AndAlso Grid.Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = ID))
                                                       Grid.Selected.Rows.Clear()
                                                       Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID).Selected = True
                                                       Assert.Equal(ID, CInt(Grid.Selected.Rows(0).Cells("ID").Value))

@@ -68,13 +68,14 @@ Public Class SkladIOSTests
     Private Function Otevrit() As IxleZa.Sklad.frmIOS
         Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(224))
         Dim F As New IxleZa.Sklad.frmIOS With {.ModuleKey = "IOS_MGM"}
+        Dim Konec = Now.AddMinutes(2)
         Using Tick As New Timer With {.Interval = 150}
             AddHandler Tick.Tick, Sub()
+                                      ' The list is handled once loaded; after two minutes it is cancelled (and the supplier is not chosen).
                                       Dim d = Application.OpenForms.OfType(Of Ixleza.Partneri.UI_Seznam).FirstOrDefault(Function(x) x.Visible AndAlso x.Tag Is Nothing)
-                                      If d Is Nothing Then Return
+                                      If d Is Nothing OrElse Prosle(Konec) OrElse Not Pripraven(d) Then Return
                                       d.Tag = -1
                                       Dim Grd = Find(Of Core.IxleZaGrid)(d, "Grd")
-                                      WaitFor(Function() Grd.Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = Dodavatel))
                                       Grd.Selected.Rows.Clear()
                                       Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = Dodavatel).Selected = True
                                       Find(Of Button)(d, "BtnOK").PerformClick()

@@ -105,11 +105,12 @@ Public Class VydejkaEditorTests
     End Sub
 
     ''' <summary>
-    ''' The partner list is ready once its background load has put the partner in the grid (a step
-    ''' run earlier can run inside that load's DoEvents, where the rows never come); others at once.
+    ''' The partner list is ready once its background load has filled the grid (Dialogove.Pripraven: a
+    ''' step run earlier can run inside that load's DoEvents, where the rows never come), or at once
+    ''' when it is to be cancelled; others at once.
     ''' </summary>
     Private Function Pripraveno(f As Form) As Boolean
-        Return Not TypeOf f Is Ixleza.Partneri.UI_Seznam OrElse ZrusitSeznam OrElse Find(Of Core.IxleZaGrid)(f, "Grd").Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = Partner)
+        Return ZrusitSeznam OrElse Dialogove.Pripraven(f)
     End Function
 
     Private Sub Krok(f As Form)

@@ -85,9 +85,11 @@ Public Class ZapoctyTests
     ''' <summary>Runs Action, which opens a modal window; Act gets it on each tick until it returns True.</summary>
     Private Shared Sub WithDialog(Action As Action, Match As Func(Of Form, Boolean), Act As Func(Of Form, Boolean))
         Dim Done As Boolean = False
+        Dim Konec = Now.AddMinutes(2)
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()
-                                      If Done Then Return
+                                      ' After two minutes the windows still open are cancelled (the test fails).
+                                      If Done OrElse Prosle(Konec) Then Return
                                       Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(d) d.Visible AndAlso d.Modal AndAlso Match(d))
                                       If Dlg IsNot Nothing Then Done = Act(Dlg)
                                   End Sub
