@@ -14,7 +14,7 @@ Public Class AdvancedReportingTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         IDSmernice = CInt(Value("INSERT INTO SMERNICE (Nazev, ID_Vrstva) VALUES (N'Směrnice přehledu AR', 1); SELECT SCOPE_IDENTITY()"))
         IDReport = CInt(Value("INSERT INTO AdvancedReporting_ListOfReports (Nazev, Skupina) VALUES (N'Směrnice AR', N'Testy AR'); SELECT SCOPE_IDENTITY()"))
         Dim File = IO.Path.GetTempFileName

@@ -20,7 +20,7 @@ Public Class AresTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Environment.SetEnvironmentVariable("IXLEZA_ARES_URL", "http://127.0.0.1:" & Port)
         Environment.SetEnvironmentVariable("IXLEZA_VIES_URL", "http://127.0.0.1:" & Port & "/vies")
         Environment.SetEnvironmentVariable("IXLEZA_CRPDPH_URL", "http://127.0.0.1:" & Port & "/crpdph")

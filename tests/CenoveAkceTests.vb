@@ -17,7 +17,7 @@ Public Class CenoveAkceTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Posledni = CInt(Value("SELECT isnull(max(ID),0) FROM SKLAD_Produkty_Akce"))
     End Sub
 

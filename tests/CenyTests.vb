@@ -18,7 +18,7 @@ Public Class CenyTests
     Public Sub New(Fixture As StartFixture)
         ' The seeded admin (a supervisor) is logged in; NoMainForm stands for the main window.
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 2, 1, "Admin", "", True, "admin", 0, 0, Core.Login.Enums.LoginTypes.NamePassword, Core.Login.Enums.InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Dodavatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel_Zkratka, JeDodavatel_Zbozi) VALUES (N'Ceny Test s.r.o.', N'CT', 1); SELECT SCOPE_IDENTITY()"))
         Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, TecDoc_BrandName) VALUES (1, N'CT-100', N'CTBRAND'); SELECT SCOPE_IDENTITY()"))
         Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, Cena_Nakupni, ID_Dodavatel) VALUES (2, @ID, N'CT-100', 100, " & Dodavatel & "); SELECT SCOPE_IDENTITY()", Skupina))

@@ -1,4 +1,4 @@
-Imports System.Windows.Forms
+﻿Imports System.Windows.Forms
 Imports Core.Login.Enums
 
 ''' <summary>
@@ -38,7 +38,7 @@ Public Class ClientTests
                                           Lock.BeginInvoke(New MethodInvoker(Sub() Find(Of Ixleza.Controls.IStandardButton)(Lock, "BtnOK").PerformClick()))
                                           Return
                                       End If
-                                      Dim Msg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot Lock)
+                                      Dim Msg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot Lock AndAlso f.Modal AndAlso f.Visible)
                                       If Msg Is Nothing Then Return
                                       Tick.Stop()
                                       Msg.Close()

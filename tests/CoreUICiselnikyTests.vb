@@ -10,7 +10,7 @@ Imports System.Windows.Forms
 Public Class CoreUICiselnikyTests
 
     Public Sub New(Fixture As StartFixture)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
     End Sub
 
     Private Shared Function Value(Sql As String, ID As Integer) As Object

@@ -20,7 +20,7 @@ Public Class CrossTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         ' The ADODB connection the screens work through, opened after login as the start does.
         Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
         For Each t In Tables

@@ -14,7 +14,7 @@ Public Class DashboardTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         LastPane = CInt(Value("SELECT isnull(max(ID), 0) FROM UZIVATELE_DashboardPanes"))
         LastPlan = CInt(Value("SELECT isnull(max(ID), 0) FROM BI_MonthPlan"))
         ' This month's issued document: goods 1000 (2 pieces bought at 300) and a service of 200.

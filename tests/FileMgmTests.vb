@@ -20,7 +20,7 @@ Public Class FileMgmTests
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, Core.Login.Enums.LoginTypes.NamePassword, Core.Login.Enums.InterfaceTypes.Standard, New Collection)
         Core.CurrentConnection.mdCurrent.InitCurrnetConnection()
         Core.CoreProperties.CoreInfo.State = Core.Enums.SystemState.AP_WORKING
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

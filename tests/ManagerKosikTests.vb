@@ -17,7 +17,7 @@ Public Class ManagerKosikTests
 
     Public Sub New(Fixture As StartFixture)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
     End Sub

@@ -19,7 +19,7 @@ Public Class MzdyTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         IDOsoba = CInt(Value("INSERT INTO UZIVATELE (Jmeno, Prijmeni, Je_Zamestnanec, Je_Zamestnanec_Aktivni, Archivace) VALUES (N'Jana', N'Mzdová', 1, 1, 0); SELECT SCOPE_IDENTITY()"))
         IDSkupina = CInt(Value("INSERT INTO MZDY_CIS_Skupiny (Nazev, Hodnoceni_Castka) VALUES (N'Prodejci', 5000); SELECT SCOPE_IDENTITY()"))
         Value("INSERT INTO MZDY_CIS_Skupiny_Hodnoceni (ID_Skupina, Nazev, Dulezitost) VALUES (@ID, N'Obrat', 2); INSERT INTO MZDY_CIS_Skupiny_Hodnoceni (ID_Skupina, Nazev, Dulezitost) VALUES (@ID, N'Docházka', 3)", IDSkupina)

@@ -22,7 +22,7 @@ Public Class PartneriTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Core.NETCore.Partneri.Partner.SetNew(PCLInterface_Partneri.GetNew)
         Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
         Value("DELETE FROM GLOBAL_Setting_User WHERE SET_ID=" & SetInsideMainWindow & " AND SET_IDUser=1; INSERT INTO GLOBAL_Setting_User (SET_ID, SET_IDUser, SET_VALUE) VALUES (" & SetInsideMainWindow & ", 1, '1')")

@@ -22,7 +22,7 @@ Public Class PohledavkyTests
     Public Sub New(Fixture As StartFixture)
         Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
         Core.NETCore.PohledavkyBaliky.BalikPohledavek.SetNew(IxleZa.Pohledavky.PCLBalikyPohledavek.GetInterface)
         PosledniBalik = CInt(Value("SELECT isnull(max(ID),0) FROM DOKLADY_Pohledavky_Baliky"))

@@ -18,7 +18,7 @@ Public Class PrevodTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         ' MapClasses: the transfer interface is 032's.
         Core.NETCore.Warehouse.Transfer.SetNew(IxleZa.Prevod.PCLPrevody.GetNew)
         ' Centre 1 (db/90_seed.sql) holds both warehouses; the user works in the source one.

@@ -19,7 +19,7 @@ Public Class PrijemDokladyTests
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Core.NETCore.Warehouse.Prijemka.SetNew(PCLPrijemky.GetNew)
         IDDodavatel = CInt(Value("INSERT INTO SYSTEM_KONTAKTY (NazevFirmy, JeDodavatel_Zkratka) VALUES (N'Chyby dodavatel', N'CHD') SELECT SCOPE_IDENTITY()"))
         IDProdukt1 = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, Nazev_Polozky, ID_Dodavatel) VALUES (2, N'CHYB-1', N'Chybny 1', @ID) SELECT SCOPE_IDENTITY()", IDDodavatel))

@@ -13,7 +13,7 @@ Public Class ProduktySkupinyTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         ' The holders of product and group cards, as the program's MapClasses sets them.
         Core.NETCore.Produkty.Produkt.SetNew(IxleZa.Produkty.PCLProdukty.GetNew)
         Core.NETCore.Produkty.Skupina.SetNew(IxleZa.Produkty.PCLSkupiny.GetNew)

@@ -19,7 +19,7 @@ Public Class SkladIOSTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Core.NETCore.Partneri.Partner.SetNew(Ixleza.Partneri.PCLInterface_Partneri.GetNew)
         Dodavatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel, JeDodavatel, Dodavatel_PouzivatVyrobce, Dodavatel_PouzivatPrefix, Dodavatel_Procenta) VALUES (N'T008I Dodavatel', 0, 0, 1, 1, 0, 5); SELECT SCOPE_IDENTITY()"))
         Value("INSERT INTO TECDOC_Brands (TecDoc_ID, Name) VALUES (@ID, 'T008I')", Brand)

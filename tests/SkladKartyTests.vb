@@ -20,7 +20,7 @@ Public Class SkladKartyTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
         Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, ID_Mena) VALUES (N'T008K odběratel', 1); SELECT SCOPE_IDENTITY()"))
         Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T008K-1', 1); SELECT SCOPE_IDENTITY()"))

@@ -21,7 +21,7 @@ Public Class SkladSpravaTests
     Public Sub New(Fixture As StartFixture)
         Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
         IDProdukt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi) VALUES (N'T035'); SELECT SCOPE_IDENTITY()"))
         IDKarta = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO) VALUES (1, @ID, 3); SELECT SCOPE_IDENTITY()", IDProdukt))

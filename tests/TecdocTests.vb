@@ -17,7 +17,7 @@ Public Class TecdocTests
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
-        Core.NETCore.UserInterface.MainForm.SetNew(New NoMainForm)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Core.NETCore.Catalogs.Tecdoc.TecDocInterface.SetNew(Ixleza.Tecdoc.PCL.GetNew)
     End Sub
 
