@@ -16,7 +16,7 @@ Public Class CenyTests
     Private ReadOnly Produkt As Integer
 
     Public Sub New(Fixture As StartFixture)
-        ' The seeded admin (a supervisor) is logged in; NoMainForm stands for the main window.
+        ' The seeded admin (a supervisor) is logged in; 020's MainForm is the main window.
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 2, 1, "Admin", "", True, "admin", 0, 0, Core.Login.Enums.LoginTypes.NamePassword, Core.Login.Enums.InterfaceTypes.Standard, New Collection)
         Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Dodavatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel_Zkratka, JeDodavatel_Zbozi) VALUES (N'Ceny Test s.r.o.', N'CT', 1); SELECT SCOPE_IDENTITY()"))

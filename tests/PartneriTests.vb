@@ -15,7 +15,7 @@ Imports Ixleza.Partneri
 Public Class PartneriTests
     Implements IDisposable
 
-    ' User setting: forms open inside the main window (NoMainForm shows them modeless).
+    ' User setting: forms open inside the main window (020's MainForm shows them as its children).
     Private Const SetInsideMainWindow As Integer = 30000010
 
     Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage

@@ -151,7 +151,7 @@ Public Class StartTests
 
         Private Sub Tick_Tick(sender As Object, e As EventArgs) Handles Tick.Tick
             Dim Dlg As Form = FindForm(Function(f) TypeOf f Is Core.Login.dlgLogin)
-            Dim Other As Form = FindForm(Function(f) Not TypeOf f Is Core.Login.dlgLogin)
+            Dim Other As Form = FindForm(Function(f) Not TypeOf f Is Core.Login.dlgLogin AndAlso f.Modal AndAlso f.Visible)
             Select Case Step_
                 Case 0
                     If Dlg Is Nothing OrElse Not Dlg.Visible Then Return
