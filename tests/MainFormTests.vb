@@ -31,7 +31,6 @@ Public Class MainFormTests
         For Each f In MainWindow.MdiChildren
             f.Close()
         Next
-        MainWindow.Hide()
         Core.NETCore.UserInterface.MainForm.SetNew(Before)
     End Sub
 
