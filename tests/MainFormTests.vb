@@ -59,6 +59,17 @@ Public Class MainFormTests
     <InlineData("BANK_VYPIS", "IxleZa.Banka.FrmSeznamVypisu")>
     <InlineData("ZAMESTNANCI", "IxleZa.Personalistika.frmZamestnanci")>
     <InlineData("CISELNIKY", "Core.Ciselniky.SeznamCiselniku")>
+    <InlineData("UNIPARTS", "IxleZa.Produkty.frmUniPartsCatalog")>
+    <InlineData("CENOVE_AKCE", "IxleZa.Produkty.FrmCenoveAkce")>
+    <InlineData("ADVCOMP", "IxleZa.Produkty.frmAdvancedComparator")>
+    <InlineData("PRIJEMKY", "IxleZa.Prijem.frmList_Prijemky")>
+    <InlineData("OBJED_DODAV", "IxleZa.Objednavky.frmList_ObjednavkyVydane")>
+    <InlineData("PriceMgm", "IxleZa.Ceny.frmPriceManager")>
+    <InlineData("SKLAD_UMISTENI", "IxleZa.Sklad.Sprava.frmSpravceUmisteni")>
+    <InlineData("PRIJMOVE_DOKLADY", "IxleZa.Pokladna.FrmSeznam_PrijmoveDoklady")>
+    <InlineData("SMLOUVY_SEZNAM", "IxleZa.Smlouvy.FrmSeznamSmluv")>
+    <InlineData("CROSS_FIND", "IxleZa.Cross.FrmCross")>
+    <InlineData("PREVODY_ZBOZI", "IxleZa.Prevod.frmList_Prevody")>
     Public Sub MenuKeyOpensItsWindowInTheMainWindow(Key As String, FormType As String)
         MainWindow.RunModule(Key)
         Assert.Contains(MainWindow.MdiChildren, Function(f) f.GetType.FullName = FormType)
