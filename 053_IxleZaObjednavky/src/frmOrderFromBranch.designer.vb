@@ -151,7 +151,7 @@ Partial Class frmOrderFromBranch
         Me.Grd.RowIndicatorCondition_YelowLight = -1
         Me.Grd.RowIndicatorEnabled = False
         Me.Grd.RowIndicatorFieldData = ""
-        Me.Grd.SetDataReadOnly = False
+        Me.Grd.SetDataReadOnly = True
         Me.Grd.Size = New System.Drawing.Size(1092, 439)
         Me.Grd.StyleSetName = "gridstyle1"
         Me.Grd.TabIndex = 1

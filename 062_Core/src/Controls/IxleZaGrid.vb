@@ -654,12 +654,6 @@ Public Class IxleZaGrid
         iDataSet = ds
         ' InitializeRow, raised while binding, may still fill the rows' display columns.
         Me.SetDataBinding(ds, ds.Tables(0).TableName)
-        ' Jen pro uzivatele: kod formulare smi radky dal plnit (022 frmUniPartsCatalog doplni ceny).
-        If SetDataReadOnly Then
-            For Each c As DataGridViewColumn In Me.Columns
-                c.ReadOnly = True
-            Next
-        End If
         RefreshSummaries()
         If Selection IsNot Nothing AndAlso Selection.Count > 0 Then SelectIDs(Selection, iLastKeyColumn)
         UpdateInfoPanel()
@@ -918,6 +912,19 @@ Public Class IxleZaGrid
             Case Keys.Delete
                 If FirstSelectedRow() IsNot Nothing Then RaiseEvent OnDelete()
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' S SetDataReadOnly jsou sloupce pro uzivatele jen pro cteni; kod formulare smi radky dal plnit
+    ''' (022 frmUniPartsCatalog doplni ceny) a jeho InitializeLayout, volany po tomto, smi sloupce povolit.
+    ''' </summary>
+    Private Sub Me_InitializeLayout(ByVal sender As Object, ByVal e As InitializeLayoutEventArgs) Handles Me.InitializeLayout
+        If Not SetDataReadOnly Then Return
+        For Each b As UltraGridBand In e.Layout.Bands
+            For Each c As UltraGridColumn In b.Columns
+                c.CellActivation = Activation.NoEdit
+            Next
+        Next
     End Sub
 
     Private Sub Me_InitializeRow(ByVal sender As Object, ByVal e As InitializeRowEventArgs) Handles Me.InitializeRow
