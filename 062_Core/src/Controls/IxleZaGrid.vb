@@ -653,7 +653,12 @@ Public Class IxleZaGrid
         RaiseEvent OnAsyncDataLoaded(ds)
         iDataSet = ds
         ' InitializeRow, raised while binding, may still fill the rows' display columns.
-        Me.SetDataBinding(ds, ds.Tables(0).TableName)
+        iBindingLoaded = True
+        Try
+            Me.SetDataBinding(ds, ds.Tables(0).TableName)
+        Finally
+            iBindingLoaded = False
+        End Try
         RefreshSummaries()
         If Selection IsNot Nothing AndAlso Selection.Count > 0 Then SelectIDs(Selection, iLastKeyColumn)
         UpdateInfoPanel()
@@ -915,11 +920,12 @@ Public Class IxleZaGrid
     End Sub
 
     ''' <summary>
-    ''' S SetDataReadOnly jsou sloupce pro uzivatele jen pro cteni; kod formulare smi radky dal plnit
+    ''' S SetDataReadOnly jsou sloupce nactenych dat (LoadData) pro uzivatele jen pro cteni; kod formulare smi radky dal plnit
     ''' (022 frmUniPartsCatalog doplni ceny) a jeho InitializeLayout, volany po tomto, smi sloupce povolit.
     ''' </summary>
+    Private iBindingLoaded As Boolean
     Private Sub Me_InitializeLayout(ByVal sender As Object, ByVal e As InitializeLayoutEventArgs) Handles Me.InitializeLayout
-        If Not SetDataReadOnly Then Return
+        If Not SetDataReadOnly OrElse Not iBindingLoaded Then Return
         For Each b As UltraGridBand In e.Layout.Bands
             For Each c As UltraGridColumn In b.Columns
                 c.CellActivation = Activation.NoEdit
