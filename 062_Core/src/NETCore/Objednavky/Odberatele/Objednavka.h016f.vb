@@ -70,7 +70,7 @@ Partial Public Class Objednavka
     ''' <summary>Polozka IDPolozka je za akcni cenu (OBJEDNAVKY_Polozky.ActionPrice).</summary>
     Public Shared Property AkcniCena(ByVal IDPolozka As Integer) As Boolean
         Get
-            Return Val(PrecistPolozku(IDPolozka, "ActionPrice") & "") = 1
+            Return Val(Polozka.Hodnota(IDPolozka, "ActionPrice") & "") = 1
         End Get
         Set(ByVal value As Boolean)
             Provest("UPDATE OBJEDNAVKY_Polozky SET ActionPrice=@H WHERE ID=@ID", IDPolozka, If(value, 1, 0))
@@ -95,16 +95,6 @@ Partial Public Class Objednavka
         Dim ID As Integer = CreateItem(IDObjednavka, IDProdukt, Mnozstvi, 0, 0, Mnozstvi, CenaMJ, CenaMJPoSleve, SlevaProcenta)
         If ID > 0 Then Provest("UPDATE OBJEDNAVKY_Polozky SET ID_TypPolozky=2 WHERE ID=@ID", ID, Nothing)
         Return ID
-    End Function
-
-    Private Shared Function PrecistPolozku(ByVal IDPolozka As Integer, ByVal Sloupec As String) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM OBJEDNAVKY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDPolozka)
-            Return cm.ExecuteScalar()
-        Finally
-            Database.Close(cm)
-        End Try
     End Function
 End Class
 End Namespace

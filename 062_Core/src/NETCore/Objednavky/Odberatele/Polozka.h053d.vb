@@ -44,7 +44,7 @@ Partial Public Class Polozka
         End Set
     End Property
 
-    Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
+    Friend Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
         Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM OBJEDNAVKY_Polozky WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", ID)
