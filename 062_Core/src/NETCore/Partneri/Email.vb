@@ -55,13 +55,14 @@ Public Class Email
 
     Private Shared Function Read(ByVal Podminka As String, ByVal IDPartner As Integer) As SortedList(Of String, PartnerContactInfo)
         Dim L As New SortedList(Of String, PartnerContactInfo)
-        Dim Cmd As New SqlCommand("SELECT ID, ObsahKontaktu FROM SYSTEM_Kontakty_SeznamKontaktu WITH (NOLOCK) WHERE KontaktID = @ID AND " & Podminka & " ORDER BY ID", NETCore.Database.Connection)
+        ' IDPartner -1: kontakty vsech partneru.
+        Dim Cmd As New SqlCommand("SELECT ID, KontaktID, ObsahKontaktu FROM SYSTEM_Kontakty_SeznamKontaktu WITH (NOLOCK) WHERE (@ID = -1 OR KontaktID = @ID) AND " & Podminka & " ORDER BY ID", NETCore.Database.Connection)
         Cmd.Parameters.AddWithValue("@ID", IDPartner)
         Cmd.Parameters.AddWithValue("@Typ", TypEshopEmail)
         Dim R As SqlDataReader = Cmd.ExecuteReader
         Try
             While R.Read
-                L.Add(CStr(R("ID")), New PartnerContactInfo With {.GUID = CStr(R("ID")), .IDPartner = IDPartner, .Content = Trim(R("ObsahKontaktu") & "")})
+                L.Add(CStr(R("ID")), New PartnerContactInfo With {.GUID = CStr(R("ID")), .IDPartner = CInt(Val(R("KontaktID") & "")), .Content = Trim(R("ObsahKontaktu") & "")})
             End While
         Finally
             R.Close()
@@ -92,19 +93,7 @@ Public Class Email
     ''' (typ kontaktu 424) vsech partneru, podle ID kontaktu.
     ''' </summary>
     Public Shared Function GetNewsletterEmails() As SortedList(Of String, PartnerContactInfo)
-        Dim L As New SortedList(Of String, PartnerContactInfo)
-        Dim Cmd As New SqlCommand("SELECT ID, KontaktID, ObsahKontaktu FROM SYSTEM_Kontakty_SeznamKontaktu WITH (NOLOCK) WHERE TypKontaktuID = @Typ AND ObsahKontaktu LIKE '%@%' ORDER BY ID", NETCore.Database.Connection)
-        Cmd.Parameters.AddWithValue("@Typ", TypEshopEmail)
-        Dim R As SqlDataReader = Cmd.ExecuteReader
-        Try
-            While R.Read
-                L.Add(CStr(R("ID")), New PartnerContactInfo With {.GUID = CStr(R("ID")), .IDPartner = CInt(Val(R("KontaktID") & "")), .Content = Trim(R("ObsahKontaktu") & "")})
-            End While
-        Finally
-            R.Close()
-            NETCore.Database.Close(Cmd)
-        End Try
-        Return L
+        Return Read("TypKontaktuID = @Typ AND ObsahKontaktu LIKE '%@%'", -1)
     End Function
 End Class
 End Namespace
