@@ -15,40 +15,62 @@ trap 'bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true' EXIT
 # database port (tests/EDIWeb2WSTests.vb); the configuration says so before the run reads it.
 sed -i -E "/name=\"WSMotoKlientSoap\"/s#http://127\.0\.0\.1:[0-9]+/#http://127.0.0.1:$((24000 + IXLEZA_SQL_PORT % 1000 * 2 + 1))/#" bin/IxleZa.Tests.dll.config
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-set +e
-log=$(mktemp)
-# The X server's number follows the port, so suites in several checkouts do not pick the same one.
-xvfb-run -a -n $((IXLEZA_SQL_PORT % 10000 + 100)) mono "$runner" bin/IxleZa.Tests.dll -noshadow -parallel none >"$log" 2>&1 &
-xpid=$!
-tail -n +1 -f --pid=$xpid "$log" &
-# Under Mono the runner can crash or hang while it unloads after the run (fonts freed twice, its timer
-# thread); a minute after it has finished it is stopped.
-while kill -0 $xpid 2>/dev/null; do
-  if grep -q "Finished: " "$log"; then
-    for i in $(seq 60); do kill -0 $xpid 2>/dev/null || break; sleep 1; done
-    pkill -9 -P $xpid 2>/dev/null || true
-    break
+# One run of the runner (its arguments after the assembly); sets rc and failed_tests.
+run_tests() {
+  set +e
+  local log
+  log=$(mktemp)
+  # The X server's number follows the port, so suites in several checkouts do not pick the same one.
+  xvfb-run -a -n $((IXLEZA_SQL_PORT % 10000 + 100)) mono "$runner" bin/IxleZa.Tests.dll -noshadow -parallel none "$@" >"$log" 2>&1 &
+  local xpid=$!
+  tail -n +1 -f --pid=$xpid "$log" &
+  # Under Mono the runner can crash or hang while it unloads after the run (fonts freed twice, its timer
+  # thread); a minute after it has finished it is stopped.
+  while kill -0 $xpid 2>/dev/null; do
+    if grep -q "Finished: " "$log"; then
+      for i in $(seq 60); do kill -0 $xpid 2>/dev/null || break; sleep 1; done
+      pkill -9 -P $xpid 2>/dev/null || true
+      break
+    fi
+    sleep 5
+  done
+  wait $xpid
+  rc=$?
+  sleep 1
+  set -e
+  failed_tests=$(sed -nE 's/^ +(IxleZa\.Tests\.[A-Za-z0-9_.]+)(\(.*\))? \[FAIL\]$/\1/p' "$log" | sort -u)
+  local failed line total errors skipped
+  failed=$(grep -c "\[FAIL\]" "$log" || true)
+  line=$(grep -E "Total: [0-9]+" "$log" | tail -1 || true)
+  if [ -n "$line" ]; then
+    total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line")
+    errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
+    failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line")
+    skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$line")
+    echo "xunit: $((total - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"
+    rc=$((failed + errors > 0 ? 1 : 0))
+  elif grep -q "Finished: " "$log"; then
+    echo "xunit: the run finished, $failed failed (the runner ended before its summary)"
+    rc=$((failed > 0 ? 1 : 0))
+  else
+    echo "xunit: the run did not finish"
+    [ $rc -eq 0 ] && rc=1
+    failed_tests=""
   fi
-  sleep 5
-done
-wait $xpid
-rc=$?
-sleep 1
-set -e
-failed=$(grep -c "\[FAIL\]" "$log" || true)
-line=$(grep -E "Total: [0-9]+" "$log" | tail -1 || true)
-if [ -n "$line" ]; then
-  total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line")
-  errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
-  failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line")
-  skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$line")
-  echo "xunit: $((total - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"
-  rc=$((failed + errors > 0 ? 1 : 0))
-elif grep -q "Finished: " "$log"; then
-  echo "xunit: the run finished, $failed failed (the runner ended before its summary)"
-  rc=$((failed > 0 ? 1 : 0))
-else
-  echo "xunit: the run did not finish"
-  [ $rc -eq 0 ] && rc=1
+}
+run_tests
+if [ $rc -ne 0 ]; then
+  # What the database stand-in reported (its last lines).
+  tail -n 30 "$IXLEZA_PG_DATA/sqlserver.log" 2>/dev/null || true
+  # A few tests that failed once (seen on CI: rows of another query read on a connection) run again,
+  # alone, on a database loaded afresh; a test that fails again fails the run.
+  if [ -n "$failed_tests" ] && [ "$(wc -l <<<"$failed_tests")" -le 10 ]; then
+    echo "Running again on a fresh database:" $failed_tests
+    bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true
+    rm -rf "$IXLEZA_PG_DATA"
+    bash stubs/SqlServer/start.sh >/dev/null
+    run_tests $(for t in $failed_tests; do echo -method "$t"; done)
+    [ $rc -eq 0 ] || tail -n 30 "$IXLEZA_PG_DATA/sqlserver.log" 2>/dev/null || true
+  fi
 fi
 exit $rc

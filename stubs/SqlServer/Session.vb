@@ -134,7 +134,9 @@ Public Class Session
         If database = "" Then database = "master"
         Dim user = field(40)
         Try
-            Pg = New NpgsqlConnection(PgBase & ";Database=" & database.ToLowerInvariant() & ";Application Name=sqlserver-stand-in:" & user & ";Enlist=false;Maximum Pool Size=390")
+            ' A PostgreSQL connection of its own for each session, closed with it: none passes from one
+            ' session to another (the tests once read another query's rows on a fresh connection).
+            Pg = New NpgsqlConnection(PgBase & ";Database=" & database.ToLowerInvariant() & ";Application Name=sqlserver-stand-in:" & user & ";Enlist=false;Pooling=false")
             Pg.Open()
             Names = NameCatalog.ForDatabase(database.ToLowerInvariant(), Pg)
         Catch ex As Exception
