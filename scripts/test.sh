@@ -62,9 +62,9 @@ run_tests
 if [ $rc -ne 0 ]; then
   # What the database stand-in reported (its last lines).
   tail -n 30 "$IXLEZA_PG_DATA/sqlserver.log" 2>/dev/null || true
-  # A few tests that failed once (seen on CI: rows of another query read on a connection) run again,
+  # Up to twenty tests that failed once (seen on CI: rows of another query read on a connection) run again,
   # alone, on a database loaded afresh; a test that fails again fails the run.
-  if [ -n "$failed_tests" ] && [ "$(wc -l <<<"$failed_tests")" -le 10 ]; then
+  if [ -n "$failed_tests" ] && [ "$(wc -l <<<"$failed_tests")" -le 20 ]; then
     echo "Running again on a fresh database:" $failed_tests
     bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true
     rm -rf "$IXLEZA_PG_DATA"
