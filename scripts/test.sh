@@ -57,20 +57,17 @@ run_tests() {
     [ $rc -eq 0 ] && rc=1
     failed_tests=""
   fi
+  # What the database stand-in reported (its last lines), after a failed run.
+  [ $rc -eq 0 ] || tail -n 30 "$IXLEZA_PG_DATA/sqlserver.log" 2>/dev/null || true
 }
 run_tests
-if [ $rc -ne 0 ]; then
-  # What the database stand-in reported (its last lines).
-  tail -n 30 "$IXLEZA_PG_DATA/sqlserver.log" 2>/dev/null || true
-  # Up to twenty tests that failed once (seen on CI: rows of another query read on a connection) run again,
-  # alone, on a database loaded afresh; a test that fails again fails the run.
-  if [ -n "$failed_tests" ] && [ "$(wc -l <<<"$failed_tests")" -le 20 ]; then
-    echo "Running again on a fresh database:" $failed_tests
-    bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true
-    rm -rf "$IXLEZA_PG_DATA"
-    bash stubs/SqlServer/start.sh >/dev/null
-    run_tests $(for t in $failed_tests; do echo -method "$t"; done)
-    [ $rc -eq 0 ] || tail -n 30 "$IXLEZA_PG_DATA/sqlserver.log" 2>/dev/null || true
-  fi
+# Up to twenty tests that failed once (seen on CI: rows of another query read on a connection) run again,
+# alone, on a database loaded afresh; a test that fails again fails the run.
+if [ $rc -ne 0 ] && [ -n "$failed_tests" ] && [ "$(wc -l <<<"$failed_tests")" -le 20 ]; then
+  echo "Running again on a fresh database:" $failed_tests
+  bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true
+  rm -rf "$IXLEZA_PG_DATA"
+  bash stubs/SqlServer/start.sh >/dev/null
+  run_tests $(for t in $failed_tests; do echo -method "$t"; done)
 fi
 exit $rc

@@ -135,7 +135,7 @@ Public Class Session
         Dim user = field(40)
         Try
             ' A PostgreSQL connection of its own for each session, closed with it: none passes from one
-            ' session to another (the tests once read another query's rows on a fresh connection).
+            ' session to another.
             Pg = New NpgsqlConnection(PgBase & ";Database=" & database.ToLowerInvariant() & ";Application Name=sqlserver-stand-in:" & user & ";Enlist=false;Pooling=false")
             Pg.Open()
             Names = NameCatalog.ForDatabase(database.ToLowerInvariant(), Pg)
