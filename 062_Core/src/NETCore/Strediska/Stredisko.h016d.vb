@@ -8,26 +8,26 @@ Namespace NETCore.Strediska
 ''' </summary>
 Partial Public Class Stredisko
     Public Shared Function TiskMeziPobObj(ByVal IDStredisko As Integer) As Boolean
-        Return Val(TiskMeziPob("TiskMeziPobObj", IDStredisko)) = 1
+        Return Val(Hodnota("TiskMeziPobObj", IDStredisko)) = 1
     End Function
 
     Public Shared Function TiskMeziPobObj_IDReport(ByVal IDStredisko As Integer) As Integer
-        Return CInt(Val(TiskMeziPob("TiskMeziPobObj_IDReport", IDStredisko)))
+        Return CInt(Val(Hodnota("TiskMeziPobObj_IDReport", IDStredisko)))
     End Function
 
     Public Shared Function TiskMeziPobObj_TiskPresVS(ByVal IDStredisko As Integer) As Boolean
-        Return Val(TiskMeziPob("TiskMeziPobObj_TiskPresVS", IDStredisko)) = 1
+        Return Val(Hodnota("TiskMeziPobObj_TiskPresVS", IDStredisko)) = 1
     End Function
 
     Public Shared Function TiskMeziPobObj_VSName(ByVal IDStredisko As Integer) As String
-        Return TiskMeziPob("TiskMeziPobObj_VSName", IDStredisko)
+        Return Hodnota("TiskMeziPobObj_VSName", IDStredisko)
     End Function
 
     Public Shared Function TiskMeziPobObj_PrinterName(ByVal IDStredisko As Integer) As String
-        Return TiskMeziPob("TiskMeziPobObj_PrinterName", IDStredisko)
+        Return Hodnota("TiskMeziPobObj_PrinterName", IDStredisko)
     End Function
 
-    Private Shared Function TiskMeziPob(ByVal Sloupec As String, ByVal IDStredisko As Integer) As String
+    Private Shared Function Hodnota(ByVal Sloupec As String, ByVal IDStredisko As Integer) As String
         Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", IDStredisko)

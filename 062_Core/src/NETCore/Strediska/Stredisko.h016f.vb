@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Namespace NETCore.Strediska
 ''' <summary>
 ''' Expedice a centralni objednavky strediska (PROVOZOVNY_CIS_Strediska): jak stredisko expeduje
@@ -27,16 +25,6 @@ Partial Public Class Stredisko
 
     Public Shared Function CentralniObjednavkyIDSklad(ByVal IDStredisko As Integer) As Integer
         Return CInt(Val(Hodnota("CentralniObjednavky_IDSklad", IDStredisko)))
-    End Function
-
-    Private Shared Function Hodnota(ByVal Sloupec As String, ByVal IDStredisko As Integer) As String
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDStredisko)
-            Return cm.ExecuteScalar & ""
-        Finally
-            Database.Close(cm)
-        End Try
     End Function
 End Class
 End Namespace
