@@ -109,17 +109,20 @@ CREATE TABLE UCTO_DPH_CIS_Sazby (
     Sazba float NULL
 )
 GO
+-- A VAT entry's rate in per cent (Sazba) beside its classification (ID_Sazba).
 ALTER TABLE UCTO_DPH ADD
     Uzamceno int NULL,
     Kurz float NULL,
     ID_Mena int NULL,
-    ID_Radek int NULL
+    ID_Radek int NULL,
+    Sazba float NULL
 GO
 ALTER TABLE UCTO_DPH_Archiv ADD
     Uzamceno int NULL,
     Kurz float NULL,
     ID_Mena int NULL,
-    ID_Radek int NULL
+    ID_Radek int NULL,
+    Sazba float NULL
 GO
 -- Kinds of VAT entry and the VAT statements (tax return, summary report, tax documents).
 CREATE TABLE UCTO_DPH_CIS_TypyPolozek (

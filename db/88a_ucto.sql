@@ -399,8 +399,8 @@ begin
         return;
     end if;
     delete from dbo.ucto_dph where id_doklad = p.id_doklad and id_sazba is not distinct from idsazba;
-    insert into dbo.ucto_dph (datum, id_doklad, id_typ, id_sazba, zaklad, dan, id_radek)
-    select coalesce(x.datum_zdanplneni, x.datum), x.id, 1, idsazba,
+    insert into dbo.ucto_dph (datum, id_doklad, id_typ, id_sazba, sazba, zaklad, dan, id_radek)
+    select coalesce(x.datum_zdanplneni, x.datum), x.id, 1, idsazba, p.dphsazba,
            sum(coalesce(l.cena_celkem_posleve, 0)), sum(coalesce(l.cena_celkem_dph, 0)),
            case when coalesce(p.dphsazba, 0) = 0 then null
                 when p.dphsazba >= (select max(sazba) from dbo.ucto_dph_cis_sazby) then 1 else 2 end

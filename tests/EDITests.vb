@@ -157,6 +157,28 @@ Public Class EDITests
     End Sub
 
     ''' <summary>
+    ''' ExportToOtherIS from the main window, with no export type saved: the window opens on its default
+    ''' (Helios Orange), and its buttons follow it (that system's export takes no file).
+    ''' </summary>
+    <Fact>
+    Public Sub ExportToOtherIS_TheWindowOpensOnItsDefaultExportType()
+        Dim Conf As New Core.NETCore.Accounting.Config.Export.GlobalExportSet
+        Dim Saved = Conf.SelectedAccounting
+        Conf.SelectedAccounting = 0
+        Try
+            MainWindow.RunModule("ExportToOtherIS")
+            Using F = Application.OpenForms.OfType(Of IxleZa.EDI.FrmExport).Last
+                Dim Typ = Find(Of UltraComboEditor)(F, "cboExportType").SelectedItem
+                Assert.NotNull(Typ)
+                Assert.Equal(IxleZa.EDI.Export.ExportType.HeliosOrange, Typ.DataValue)
+                Assert.False(Find(Of Control)(F, "btnSelectFile").Enabled)
+            End Using
+        Finally
+            Conf.SelectedAccounting = Saved
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A supplier's Bosch invoice file (the EDI document 009 reads when a received invoice is added): items
     ''' with the discount between list and net value, each delivery note named once, the surcharges as
     ''' service items.

@@ -349,6 +349,28 @@ Public Class UctoTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' DPH_PREHLED_PLNENI from the main window: the supplies tab (DenikDPH2) lists a document's VAT entry,
+    ''' as the VAT journal's generation (sp_UCTO_DPH_Polozka, FrmTools) writes it, with its rate.
+    ''' </summary>
+    <Fact>
+    Public Sub DPH_PREHLED_PLNENI_TheSuppliesTabListsADocumentsVatAtItsRate()
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, Cislo_Dokladu, Datum, Datum_ZdanPlneni) VALUES (2, 'FV-DPH-2', getdate(), getdate()); SELECT SCOPE_IDENTITY()"))
+        Try
+            Dim Polozka = CInt(Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, DPHSazba, Cena_Celkem_PoSleve, Cena_Celkem_DPH) VALUES (@ID, 21, 1000, 210); SELECT SCOPE_IDENTITY()", Doklad))
+            Value("EXEC sp_UCTO_DPH_Polozka " & Polozka)
+            MainWindow.RunModule("DPH_PREHLED_PLNENI", True)
+            Using F = MainWindow.MdiChildren.OfType(Of FrmPrehledPlneniDPH).Last
+                Dim R = Rows(Find(Of DenikDPH2)(F, "DenikDPH21").Grd).Single(Function(x) x.Cells("Cislo_Dokladu").Value & "" = "FV-DPH-2")
+                Assert.Equal(21.0, CDbl(R.Cells("Sazba").Value))
+                Assert.Equal(1000D, CDec(R.Cells("Zaklad").Value))
+                Assert.Equal(210D, CDec(R.Cells("Dan").Value))
+            End Using
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub UCTO_HLAVNIKNIHA_TheLedgerShowsTheYearsTurnoverOfTheEnteredEntries()
         Using F = Open(New FrmDenikUcetnichOperaci)

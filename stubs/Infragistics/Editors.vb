@@ -503,7 +503,7 @@ Namespace Infragistics.Win.UltraWinEditors
                 End If
                 For i = 0 To MyBase.Items.Count - 1
                     Dim it = CType(MyBase.Items(i), ValueListItem)
-                    If Object.Equals(it.DataValue, value) OrElse (it.DataValue IsNot Nothing AndAlso it.DataValue.ToString = value.ToString) Then
+                    If Global.Infragistics.Win.ValueList.SameValue(it.DataValue, value) Then
                         SelectedIndex = i
                         Return
                     End If

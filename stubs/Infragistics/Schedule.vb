@@ -145,7 +145,7 @@ Namespace Infragistics.Win.UltraWinEditors
             End Get
             Set(value As Object)
                 For i = 0 To Items.Count - 1
-                    If Object.Equals(Items(i).DataValue, value) OrElse (value IsNot Nothing AndAlso Items(i).DataValue IsNot Nothing AndAlso Items(i).DataValue.ToString = value.ToString) Then
+                    If Global.Infragistics.Win.ValueList.SameValue(Items(i).DataValue, value) Then
                         CheckedIndex = i
                         Return
                     End If

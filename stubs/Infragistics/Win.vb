@@ -755,9 +755,20 @@ Namespace Infragistics.Win
         Public ReadOnly Property ValueListItems As New ValueListItemsCollection
         Public Function FindByDataValue(value As Object) As ValueListItem
             For Each it In ValueListItems
-                If Object.Equals(it.DataValue, value) OrElse (it.DataValue IsNot Nothing AndAlso value IsNot Nothing AndAlso it.DataValue.ToString = value.ToString) Then Return it
+                If SameValue(it.DataValue, value) Then Return it
             Next
             Return Nothing
+        End Function
+        ''' <summary>
+        ''' Whether an item's data value stands for value: equal, the same text, or an enum member
+        ''' and its number (an item of ExportType.HeliosOrange for 1000).
+        ''' </summary>
+        Friend Shared Function SameValue(DataValue As Object, value As Object) As Boolean
+            If Object.Equals(DataValue, value) Then Return True
+            If DataValue Is Nothing OrElse value Is Nothing Then Return False
+            If DataValue.ToString = value.ToString Then Return True
+            Dim Number = Function(o As Object) If(TypeOf o Is [Enum], Convert.ToInt64(o).ToString, o.ToString)
+            Return Number(DataValue) = Number(value)
         End Function
         Public Function GetText(value As Object) As String
             Dim it = FindByDataValue(value)
