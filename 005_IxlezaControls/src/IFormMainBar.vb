@@ -947,6 +947,9 @@ Public Class IFormMainBar
         AktualniRok = ThisYear
         ' Porovnavac produktu (022 frmAdvancedComparator): dnesni den.
         CurrentDate = LastDay
+        ' 022: prehledy cisel TecDoc (frmTecDocNumbers) a vazanych produktu (frmVazaneProduktyPrehled) bez filtru data.
+        Your = 0
+        [Nothing] = 0
     End Enum
     Dim iStartDateRange As StartDateRanges
     Public Property StartDateRange As StartDateRanges

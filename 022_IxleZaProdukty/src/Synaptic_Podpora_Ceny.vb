@@ -115,7 +115,7 @@ Public Class Synaptic_Podpora_Ceny
     ''' finds no row and that level shows 0 % at the counter price.
     ''' </summary>
     Private Sub Delete()
-        If UI.MsgboxTranslated(Translator.LocalizedString(823), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+        If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(823), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Dim rs As New ADODB.Recordset
             ' Both values are Integers, so only numbers are concatenated into the statement.
             rs.Open("DELETE FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=" & p_PodproduktID & " AND " & _
@@ -151,7 +151,7 @@ Public Class Synaptic_Podpora_Ceny
             NETCore.Database.Close(DA)
         Catch
             ' On failure the message is shown and the grid keeps its previous binding.
-            UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
 
 

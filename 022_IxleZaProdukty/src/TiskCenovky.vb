@@ -88,7 +88,7 @@ Partial Public Class TiskCenovky
             End If
 
             CboDokument.Enabled = True
-            Dim PDS As Core.Setting.Structures.PrintDocumentSetting
+            Dim PDS As Core.[Shared].Setting.Structures.PrintDocumentSetting
 
             PDS = Core.Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
 

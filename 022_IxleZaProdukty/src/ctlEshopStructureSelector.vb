@@ -1,6 +1,6 @@
-Imports IxleZa.Core.NETCore.UI.ErrorHandler
+Imports Core.NETCore.UI.ErrorHandler
 Imports Infragistics.Win.UltraWinTree
-Imports IxleZa.Core.NETCore
+Imports Core.NETCore
 Imports System.Data.SqlClient
 Public Class ctlEshopStructureSelector
     Inherits UserControl
@@ -37,7 +37,7 @@ Public Class ctlEshopStructureSelector
            "           (SELECT count(ID) as Pocet , ID_Slozka FROM SKLAD_Produkty_EshopStructure_Connection GROUP BY ID_Slozka) " & _
            " SKLAD_Produkty_EshopStructure_Connection " & _
            "           ON SKLAD_Produkty_EshopStructure.ID=SKLAD_Produkty_EshopStructure_Connection.ID_Slozka WHERE " & _
-           "     ID_Parent=@ID_Parent ORDER BY isnull(SortIndex,0),Nazev ", IxleZa.Core.NETCore.Database.Connection)
+           "     ID_Parent=@ID_Parent ORDER BY isnull(SortIndex,0),Nazev ", Core.NETCore.Database.Connection)
             ' Node keys hold the category IDs. The root's key -1 matches top-level folders whose
             ' ID_Parent is -1.
             mSCommand.Parameters.AddWithValue("@ID_Parent", ParentNode.Key)
@@ -51,7 +51,7 @@ Public Class ctlEshopStructureSelector
                 LoadSubFolders(CurrNode)
 
             End While
-            IxleZa.Core.NETCore.Database.Close(sDr, mSCommand)
+            Core.NETCore.Database.Close(sDr, mSCommand)
         Catch ex As Exception
             HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
@@ -99,14 +99,14 @@ Public Class ctlEshopStructureSelector
                 DeleteSubFolder(CurrNode)
             Next
         End If
-        Dim mSqlCommand As New SqlCommand("DELETE SKLAD_Produkty_EshopStructure_Connection WHERE ID_Slozka=@ID", IxleZa.Core.NETCore.Database.Connection)
+        Dim mSqlCommand As New SqlCommand("DELETE SKLAD_Produkty_EshopStructure_Connection WHERE ID_Slozka=@ID", Core.NETCore.Database.Connection)
         mSqlCommand.Parameters.AddWithValue("@ID", Val(Node.Key & ""))
         mSqlCommand.ExecuteNonQuery()
-        IxleZa.Core.NETCore.Database.Close(mSqlCommand)
-        mSqlCommand = New SqlCommand("DELETE SKLAD_Produkty_EshopStructure WHERE ID=@ID", IxleZa.Core.NETCore.Database.Connection)
+        Core.NETCore.Database.Close(mSqlCommand)
+        mSqlCommand = New SqlCommand("DELETE SKLAD_Produkty_EshopStructure WHERE ID=@ID", Core.NETCore.Database.Connection)
         mSqlCommand.Parameters.AddWithValue("@ID", Val(Node.Key & ""))
         mSqlCommand.ExecuteNonQuery()
-        IxleZa.Core.NETCore.Database.Close(mSqlCommand)
+        Core.NETCore.Database.Close(mSqlCommand)
     End Sub
 #End Region
 #Region "Veejn subroutiny"

@@ -5,5 +5,7 @@ Partial Public Class CoreOld
     Public Enum enums_NazvosloviDruhSeznamu
         Nazvoslovi = 1
         Vyrobce = 2
+        ' Nazvy produktu vyrobce (022 dr_Nazev): seznam nazvoslovi.
+        Vyrobce_Produkty = 3
     End Enum
 End Class

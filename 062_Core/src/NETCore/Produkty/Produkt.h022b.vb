@@ -81,5 +81,40 @@ Partial Public Class Produkt
         Next
         Return l
     End Function
+
+    ''' <summary>Tri stavy kriteria filtru produktu (022 frmFiltrProduktu): A zobrazit, B skryt, NULL kriterium vypnuto.</summary>
+    Public Enum FilterBoolean
+        A = 1
+        B = 2
+        NULL = 3
+    End Enum
+
+    ''' <summary>Filtr seznamu produktu, jak ho upravuje 022 frmFiltrProduktu; vychozi: vse vypnuto, marze ve vsech oblastech.</summary>
+    Public Class Filtr
+        Public Enabled As Boolean = False
+        Public ViewIgnoredPriceGenaration As FilterBoolean = FilterBoolean.NULL
+        Public ViewArchived As FilterBoolean = FilterBoolean.NULL
+        Public ViewCardWithImages As FilterBoolean = FilterBoolean.NULL
+        Public ViewNoNulled As FilterBoolean = FilterBoolean.NULL
+        Public ViewCardsNum As Boolean = False
+        Public ViewCardsNum_From As String = ""
+        Public ViewCardsNum_To As String = ""
+        Public Marze_OdDo_Zapnuto As Boolean = False
+        Public Marze_Od_Procent As Double = 0
+        Public Marze_Do_Procent As Double = 0
+        Public Marze_OdDo_AllAreas As Boolean = True
+        Public Marze_OdDo_SelectedAreaID As Integer = -1
+        Public NakCena_OdDo_Zapnuto As Boolean = False
+        Public NakCena_Od As Double = 0
+        Public NakCena_Do As Double = 0
+        Public MOC_OdDo_Zapnuto As Boolean = False
+        Public MOC_Od As Double = 0
+        Public MOC_Do As Double = 0
+        Public Filter_Brand As Boolean = False
+        Public Filter_Brand_Name As String = ""
+        Public Filter_Supplier As Boolean = False
+        Public Filter_Supplier_Name As String = ""
+    End Class
+
 End Class
 End Namespace

@@ -42,5 +42,33 @@ Public Class Slucovani
             Database.Close(cm)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Slouci kartu skupiny IDSloucit do karty skupiny IDPonechat (022 frmMerge, frmMergeGroup): jeji
+    ''' produkty prejdou pod ponechanou skupinu; s Ucto prejdou na ponechanou skupinu i polozky dokladu
+    ''' vedene na slucovane skupine, s Pozice jeji skladove pozice. Slucovana skupina se s Archivovat
+    ''' archivuje, jinak smaze. Vraci False, kdyz se slouceni nepodarilo.
+    ''' </summary>
+    Public Shared Function SloucitSkupiny(ByVal IDPonechat As Integer, ByVal IDSloucit As Integer, ByVal Ucto As Boolean, ByVal Archivovat As Boolean, ByVal Pozice As Boolean) As Boolean
+        If IDPonechat < 1 OrElse IDSloucit < 1 OrElse IDPonechat = IDSloucit Then Return False
+        Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET ID_Parent=@Ponechat WHERE ID_Parent=@Sloucit; " &
+                                 "UPDATE DOKLADY_Polozky SET ID_Produkt=@Ponechat WHERE @Ucto=1 AND ID_Produkt=@Sloucit; " &
+                                 "UPDATE SKLAD_Karty_Skupiny_Pozice SET ID_Skupina=@Ponechat WHERE @Pozice=1 AND ID_Skupina=@Sloucit; " &
+                                 "UPDATE SKLAD_Produkty SET Archivace=1 WHERE ID=@Sloucit AND @Archivovat=1; " &
+                                 "DELETE FROM SKLAD_Produkty WHERE ID=@Sloucit AND @Archivovat=0", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Ponechat", IDPonechat)
+            cm.Parameters.AddWithValue("@Sloucit", IDSloucit)
+            cm.Parameters.AddWithValue("@Ucto", If(Ucto, 1, 0))
+            cm.Parameters.AddWithValue("@Pozice", If(Pozice, 1, 0))
+            cm.Parameters.AddWithValue("@Archivovat", If(Archivovat, 1, 0))
+            cm.ExecuteNonQuery()
+            Return True
+        Catch ex As Exception
+            Return False
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace
