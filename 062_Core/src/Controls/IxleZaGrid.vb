@@ -628,6 +628,8 @@ Public Class IxleZaGrid
                 If Pager.CurrentPageIndex > Pager.PageCount Then Pager.CurrentPageIndex = Pager.PageCount
                 If Pager.CurrentPageIndex < 1 Then Pager.CurrentPageIndex = 1
                 Dim SortColumn As String = IIf(Pager.ColumnSortOver = "", KeyColumn, Pager.ColumnSortOver).ToString
+                ' Řadicí sloupec z designeru, který dotaz nevrací (022 frmVazaneProduktyPrehled), nahradí klíč.
+                If Not SloupceDotazu(SQL).Contains(SortColumn, StringComparer.OrdinalIgnoreCase) Then SortColumn = KeyColumn
                 ' Řádky se očíslují podle řadicího sloupce a načte se jen rozsah aktuální stránky;
                 ' pomocný sloupec s číslem řádku se z výsledku odebere.
                 iAdapter1 = NewAdapter("SELECT * FROM (SELECT DTBLPAGE.*, ROW_NUMBER() OVER (ORDER BY [" & SortColumn & "]) AS IxlRadekStranky FROM (" & SQL & ") DTBLPAGE) DTBLROWS WHERE IxlRadekStranky > @Od AND IxlRadekStranky <= @Do ORDER BY IxlRadekStranky")
@@ -648,6 +650,18 @@ Public Class IxleZaGrid
             ShowProgress(False)
         End Try
     End Sub
+
+    ''' <summary>Nazvy sloupcu, ktere dotaz SQL vraci.</summary>
+    Private Function SloupceDotazu(ByVal SQL As String) As List(Of String)
+        Dim cm As New SqlCommand("SELECT TOP 0 * FROM (" & SQL & ") DTBLCOLS", Core.NETCore.Database.Connection)
+        cm.CommandTimeout = CommandTimeout
+        Dim rd As SqlDataReader = cm.ExecuteReader
+        Try
+            Return Enumerable.Range(0, rd.FieldCount).Select(Function(i) rd.GetName(i)).ToList
+        Finally
+            Core.NETCore.Database.Close(rd, cm)
+        End Try
+    End Function
 
     Private Sub BindLoaded(ByVal ds As DataSet, ByVal Selection As List(Of Integer))
         RaiseEvent OnAsyncDataLoaded(ds)
