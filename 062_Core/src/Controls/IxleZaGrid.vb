@@ -629,7 +629,7 @@ Public Class IxleZaGrid
                 If Pager.CurrentPageIndex < 1 Then Pager.CurrentPageIndex = 1
                 Dim SortColumn As String = IIf(Pager.ColumnSortOver = "", KeyColumn, Pager.ColumnSortOver).ToString
                 ' Řadicí sloupec z designeru, který dotaz nevrací (022 frmVazaneProduktyPrehled), nahradí klíč.
-                If Not SloupceDotazu(SQL).Contains(SortColumn, StringComparer.OrdinalIgnoreCase) Then SortColumn = KeyColumn
+                If Pager.ColumnSortOver <> "" AndAlso Not SloupceDotazu(SQL).Contains(SortColumn, StringComparer.OrdinalIgnoreCase) Then SortColumn = KeyColumn
                 ' Řádky se očíslují podle řadicího sloupce a načte se jen rozsah aktuální stránky;
                 ' pomocný sloupec s číslem řádku se z výsledku odebere.
                 iAdapter1 = NewAdapter("SELECT * FROM (SELECT DTBLPAGE.*, ROW_NUMBER() OVER (ORDER BY [" & SortColumn & "]) AS IxlRadekStranky FROM (" & SQL & ") DTBLPAGE) DTBLROWS WHERE IxlRadekStranky > @Od AND IxlRadekStranky <= @Do ORDER BY IxlRadekStranky")
