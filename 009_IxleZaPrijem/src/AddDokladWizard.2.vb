@@ -12,15 +12,12 @@ Imports COD = Core.Ciselniky.Ciselnik
 Imports CD = Core.NETCore.Doklady
 Imports Core.NETCore.Ciselniky
 Imports IxleZa.EDI
+Imports UI = Ixleza.Controls.UI
+Imports Import = IxleZa.EDI.Import
 
 Partial Public Class AddDokladWizard
     Inherits IForm
 
-    ''' <summary>
-    ''' ID returned by Create when the user confirms; the Open methods open the document only
-    ''' when this is above -1.
-    ''' </summary>
-    Private iID%
 
 #Region " Form Code "
 

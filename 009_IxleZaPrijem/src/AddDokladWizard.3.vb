@@ -357,9 +357,9 @@ Partial Class AddDokladWizard
                         ' Goods use the full overload with group and discount fields. Services use
                         ' the shorter overload, which takes no group or discount.
                         If Not ediFaktura.Faktura.Polozka(i).JeSluzba Then
-                            Doklad.CreateItem(mdCurrent.GetCurrentSessionInfo, iID, TypZobrazeniPolozek.produktova, ChkBezDPH.Checked, nm_Kurz.Value, nPocetMJ, mpi.IDSkupina, sKod, mpi.NazevPolozkyDodavatele, mpi.Znacka, nCena, nSumaCena, nSleva, nSlevaCastka, nCenaPoSleve, "", True)
+                            Core.NETCore.Doklady.Prijate.Doklad.CreateItem(mdCurrent.GetCurrentSessionInfo, iID, TypZobrazeniPolozek.produktova, ChkBezDPH.Checked, nm_Kurz.Value, nPocetMJ, mpi.IDSkupina, sKod, mpi.NazevPolozkyDodavatele, mpi.Znacka, nCena, nSumaCena, nSleva, nSlevaCastka, nCenaPoSleve, "", True)
                         Else
-                            Doklad.CreateItem(mdCurrent.GetCurrentSessionInfo, iID, ChkBezDPH.Checked, nm_Kurz.Value, nPocetMJ, sKod, mpi.NazevPolozkyDodavatele, mpi.Znacka, nCena, nSumaCena)
+                            Core.NETCore.Doklady.Prijate.Doklad.CreateItem(mdCurrent.GetCurrentSessionInfo, iID, ChkBezDPH.Checked, nm_Kurz.Value, nPocetMJ, sKod, mpi.NazevPolozkyDodavatele, mpi.Znacka, nCena, nSumaCena)
                         End If
 
                     Next
@@ -384,7 +384,7 @@ Partial Class AddDokladWizard
                             nCenaPoSleve = Math.Abs(nCenaPoSleve) * -1
                         End If
 
-                        Doklad.CreateItem(mdCurrent.GetCurrentSessionInfo, iID, TypZobrazeniPolozek.dodaciListy, ChkBezDPH.Checked, nm_Kurz.Value, nPocetMJ, mpi.IDSkupina, sKod, mpi.NazevPolozkyDodavatele, mpi.Znacka, nCena, nSumaCena, nSleva, nSlevaCastka, nCenaPoSleve, "", True)
+                        Core.NETCore.Doklady.Prijate.Doklad.CreateItem(mdCurrent.GetCurrentSessionInfo, iID, TypZobrazeniPolozek.dodaciListy, ChkBezDPH.Checked, nm_Kurz.Value, nPocetMJ, mpi.IDSkupina, sKod, mpi.NazevPolozkyDodavatele, mpi.Znacka, nCena, nSumaCena, nSleva, nSlevaCastka, nCenaPoSleve, "", True)
 
                     Next
                 End If

@@ -12,6 +12,7 @@ Imports Infragistics.Win.UltraWinTabControl
 Imports Infragistics.Win.UltraWinEditors
 Imports Infragistics.Win
 Imports System.Windows.Forms
+Imports UI = Core.NETCore.DocumentSeries.Series
 
 ''' <summary>
 ''' Modul přečíslování přijatých dokladů

@@ -86,6 +86,8 @@ Public Class ExchangeRates
         IntenalKurzHds = SellInvoice
         ' Jak je jmenuji okna prijatych dokladu (009).
         Documents = BuyInvoice
+        ' Kurz dodavatele noveho prijateho dokladu (009 AddDokladWizard).
+        Consumer = BuyInvoice
         Daily = _base
         usBuy = BuyInvoice
         BuyRate = BuyInvoice

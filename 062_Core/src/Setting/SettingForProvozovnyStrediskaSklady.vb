@@ -80,6 +80,13 @@ Namespace Setting
             End Get
         End Property
 
+        ''' <summary>Prijem na sklad, ktery neni hlavni, je povolen (radek 90000005 = 1).</summary>
+        Public Shared ReadOnly Property PovolitPrijemNaVedlejsiSklady As Boolean
+            Get
+                Return Sklad(90000005) = 1
+            End Get
+        End Property
+
     End Class
 
 End Namespace

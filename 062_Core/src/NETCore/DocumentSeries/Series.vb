@@ -79,6 +79,20 @@ Public Class Series
     End Function
 
     ''' <summary>
+    ''' Zacne radu druhu Druh znovu od jednicky (009 PrecislovaniDokladu): posledni pouzite cislo
+    ''' rady strediska relace (a spolecne rady) je 0. Rady nejsou vedene po letech, Datum tedy
+    ''' radu nevybira.
+    ''' </summary>
+    Public Shared Sub CislenaRada_Reset(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal Druh As Enums.DocumentType, ByVal Datum As Date)
+        Using cn As SqlConnection = Database.Connection
+            Dim cm As New SqlCommand("UPDATE DOKLADY_CiselneRady SET Posledni=0 WHERE DruhDokladu=@Druh AND (ID_Stredisko=@Stredisko OR ID_Stredisko IS NULL)", cn)
+            cm.Parameters.AddWithValue("@Druh", CInt(Druh))
+            cm.Parameters.AddWithValue("@Stredisko", Session.IDStredisko)
+            cm.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Zapnuto po dobu automatickeho importu EDI (023 PCL.EDIAutomatedImport): doklady se tvori bez obsluhy.
     ''' </summary>
     Public Shared Property SystemInAutomationMode As Boolean = False

@@ -24,6 +24,7 @@ Public Class Region
         Domestic = CZ
         ALR = CZ
         regUnknown = _NA
+        EU_ČR = CZ
     End Enum
 
     ''' <summary>Oblast statu IDStat: tuzemsko, je-li to stat firmy (CZ), jinak ostatni.</summary>

@@ -69,5 +69,10 @@ Public Enum UpdatePriceCondition
   NullOnly = 9
     ' Jak je jmenuji okna prijatych dokladu (009).
     Produktove = All
+    ' Jak je nabizi kontrola prijmu (009 ValidacePrijmu).
+    VsechnyCeny = All
+    JenPokudNCjeNula = NullOnly
+    JenNovaJeVetsi = NewBigger
+    JenNovaJeMensi = NewSmaller
 End Enum
 End Namespace

@@ -46,5 +46,15 @@ Public Enum DocumentType
     Paragon = Core.[Shared].DocumentSeries.Enums.DocumentType.VD_Paragon
     VydanyDoklad_PohledavkaMimoIS = Core.[Shared].DocumentSeries.Enums.DocumentType.Pohledavka
     VydanyDoklad_PohledavkaMimoIS_Zahranicni = Core.[Shared].DocumentSeries.Enums.DocumentType.Pohledavka
+    ' Rady prijatych dokladu, jak je jmenuje precislovani (009 PrecislovaniDokladu): dodaci listy,
+    ' zalohy a danove doklady (faktury, paragony a jejich opravy, tuzemske a zahranicni).
+    Delivery = Core.[Shared].DocumentSeries.Enums.DocumentType.PD_DodaciList
+    Advance = Core.[Shared].DocumentSeries.Enums.DocumentType.PD_ZalohovaFaktura
+    AdvanceInvoice = Core.[Shared].DocumentSeries.Enums.DocumentType.PD_Faktura
+    AdvanceInvoiceRec = Core.[Shared].DocumentSeries.Enums.DocumentType.PD_Faktura_Zahranicni
+    AdvanceForm = Core.[Shared].DocumentSeries.Enums.DocumentType.PD_Paragon
+    AdvanceFormRec = Core.[Shared].DocumentSeries.Enums.DocumentType.PD_Paragon_Zahranicni
+    TAInvoiceCorrection = Core.[Shared].DocumentSeries.Enums.DocumentType.PD_Dobropis
+    TAFormCorrection = Core.[Shared].DocumentSeries.Enums.DocumentType.PD_Dobropis_Zahranicni
 End Enum
 End Namespace

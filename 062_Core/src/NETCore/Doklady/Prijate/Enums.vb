@@ -69,6 +69,12 @@ Namespace NETCore.Doklady.Prijate.Enums
     NeaplikovatMarzi = Doklady
     ' Jak je jmenuje editor polozky zbozi prijateho dokladu (009 Polozka_Zbozi).
     Knihy = Doklady
+    ' Jak je jmenuji pruvodce novym dokladem, okno prejimky a kontrola prijmu (009): polozky
+    ' faktury (ID_Doklad), polozky dodaciho listu (ID_DodaciList).
+    produktova = Doklady
+    Standartni = Doklady
+    KeDnesnimuPrijmu = Doklady
+    PrimoProDodaciList = DodaciListy
     Mnozstvi_MJ_Cena_MJ_Cena_Celkem = Vse
 End Enum
 
@@ -84,6 +90,10 @@ End Enum
         ' Jak je jmenuje novy prijaty doklad (009 frmAddDoklad): import polozek ze souboru, z objednavek.
         ItemsImport = BeginImport_XML
         ItemsFromOrdersImport = BeginImport_Objednavky
+        ' Jak je jmenuje pruvodce novym prijatym dokladem (009 AddDokladWizard): ze souboru, z objednavek, carove kody.
+        FromFile = BeginImport_XML
+        FromObjednavka = BeginImport_Objednavky
+        FromSklad = BeginImport_CarKod
     End Enum
 
 End Namespace

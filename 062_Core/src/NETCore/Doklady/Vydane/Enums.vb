@@ -86,6 +86,14 @@ Namespace NETCore.Doklady.Vydane.Enums
         VydejkaInterni = Nedefinovan
         ''' <summary>Druh, ktery PCLDoklady.Add (052) dava volbe Faktura za body dialogu frmAddDoklad.</summary>
         Pohledavka_Mimo_IS = FakturaZaBody
+        ''' <summary>Zalohu zaklada pruvodce novym prijatym dokladem (009 AddDokladWizard) pod timto jmenem.</summary>
+        Vystavena = FakturaZalohova
+        ''' <summary>Druhy prijemek, podle nichz titulkuje okno prejimky (009 FrmPrejimka); zadny radek
+        ''' DOKLADY_CIS_Druhy je zde nema, okno pak ma obecny titulek.</summary>
+        PrijemkaKeZpracovani = 171
+        PrijemZeZahranici = 172
+        PrijemzObjednavky = 173
+        Prejimka = 174
     End Enum
 
     ''' <summary>Typy dokladů (DOKLADY.ID_TypDokladu): přijaté 1, vydané 2.</summary>
