@@ -350,7 +350,7 @@ Namespace Infragistics.Win.UltraWinTabControl
         Protected Overrides Function CreateControlsInstance() As Control.ControlCollection
             Return New PageCollection(Me)
         End Function
-        ''' <summary>Pages come from the Tabs; the shared page is kept aside.</summary>
+        ''' <summary>Pages come from the Tabs; the shared page is kept aside, unless a tab shows it as its page.</summary>
         Private Class PageCollection
             Inherits TabControl.ControlCollection
             Private ReadOnly _owner As UltraTabControlBase
@@ -359,7 +359,7 @@ Namespace Infragistics.Win.UltraWinTabControl
                 _owner = owner
             End Sub
             Public Overrides Sub Add(value As Control)
-                If TypeOf value Is UltraTabSharedControlsPage Then
+                If TypeOf value Is UltraTabSharedControlsPage AndAlso Not _owner.Tabs.Cast(Of UltraTab).Any(Function(t) t.TabPage Is value) Then
                     _owner.SharedControlsPage = CType(value, UltraTabSharedControlsPage)
                     Return
                 End If
