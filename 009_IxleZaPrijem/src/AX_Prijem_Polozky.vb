@@ -25,8 +25,22 @@ Public Class AX_Prijem_Polozky
     Private iTypZobrazeni As TypZobrazeniPolozek = TypZobrazeniPolozek.Vse
     Private iExRateDivide As Boolean = False
 
+    ''' <summary>Druhy polozek, ktere lze pridat: kontextova nabidka seznamu a tlacitko Nova polozka.</summary>
+    Friend WithEvents mnPridat As New ContextMenuStrip With {.Name = "mnPridat"}
+
     Public Sub New()
         Grd = AX_Prijemka_Polozky.PridatGrid(Me)
+        Grd.ContextMenuStrip = mnPridat
+        Grd.ViewAddButton = True
+        PridatDruhy()
+    End Sub
+
+    ''' <summary>Druhy nabidky mnPridat: text a typ (DOKLADY_Polozky.ID_Typ), jak ho zapisuje editor druhu.</summary>
+    Private Sub PridatDruhy()
+        For Each Druh In {("Zboží", 1), ("Služba", 2), ("Ostatní", 7), ("Sleva", 15), ("Záloha", 4), ("Korekce (zaokrouhlení)", 999)}
+            mnPridat.Items.Add(New ToolStripMenuItem(Druh.Item1) With {.Name = "mnPridat_" & Druh.Item2, .Tag = Druh.Item2})
+        Next
+        ' MISTO PRO h009b: majetek, spotreba, cenina, priplatek a zbozi se seriovymi cisly (viz Otevrit).
     End Sub
 
     ''' <summary>
@@ -64,21 +78,89 @@ Public Class AX_Prijem_Polozky
     End Sub
 
     ''' <summary>
-    ''' Dvojklik na polozku (nebo Enter) ji otevre v editoru jejiho typu (DOKLADY_Polozky.ID_Typ):
-    ''' zbozi v Polozka_Zbozi s udaji dokladu. Po ulozeni (OK, Opakovat) se polozky znovu nactou.
+    ''' Dvojklik na polozku (nebo Enter) ji otevre v editoru jejiho typu (DOKLADY_Polozky.ID_Typ,
+    ''' Otevrit). Po ulozeni (OK, Opakovat) se polozky znovu nactou.
     ''' </summary>
     Private Sub Grd_OnEdit() Handles Grd.OnEdit
         Dim ID As Integer = Grd.SelectedID
         If ID < 1 Then Exit Sub
-        Select Case Grd.SelectedID("ID_Typ")
-            Case Core.NETCore.Doklady.Vydane.Enums.TypPolozky.Zbozi
-                Using frm As New Polozka_Zbozi(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, False, iJeZahranicni, iJeBezDPH, False, iJeDobropis,
-                                               iTypZobrazeni, False, "", False, -1, False, 0, iExRateDivide)
-                    If frm.ShowDialog() = DialogResult.Cancel Then Exit Sub
-                End Using
+        Select Case Otevrit(ID, CInt(Grd.SelectedID("ID_Typ")), False)
+            Case DialogResult.OK, DialogResult.Retry
                 PoZmene()
         End Select
     End Sub
+
+    ''' <summary>Tlacitko Nova polozka prazdneho seznamu nabidne druhy polozek (mnPridat).</summary>
+    Private Sub Grd_OnAddClick() Handles Grd.OnAddClick
+        mnPridat.Show(Grd, Grd.PointToClient(Cursor.Position))
+    End Sub
+
+    Private Sub mnPridat_ItemClicked(ByVal sender As Object, ByVal e As ToolStripItemClickedEventArgs) Handles mnPridat.ItemClicked
+        mnPridat.Close()
+        Pridat(CInt(e.ClickedItem.Tag))
+    End Sub
+
+    ''' <summary>
+    ''' Prida polozku druhu Typ (DOKLADY_Polozky.ID_Typ): zalozi jeji radek (NewID) s dokladem, typem,
+    ''' smerem prijem a kurzem a otevre ho v editoru toho druhu v rezimu pridani. Editor radek ulozi,
+    ''' pri Storno ho smaze; Opakovat ulozi a prida dalsi polozku tehoz druhu.
+    ''' </summary>
+    Public Sub Pridat(ByVal Typ As Integer)
+        Dim ID As Integer = Core.NETCore.Database.NewID("DOKLADY_Polozky")
+        Dim cm As New SqlClient.SqlCommand("UPDATE DOKLADY_Polozky SET ID_Typ=@Typ, ID_Doklad=@Doklad, ID_DruhPohybu=@Pohyb, Kurz=@Kurz WHERE ID=@ID", Core.NETCore.Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@Typ", Typ)
+            cm.Parameters.AddWithValue("@Doklad", iIDDoklad)
+            cm.Parameters.AddWithValue("@Pohyb", CInt(Core.NETCore.Enums.DruhPohybu.Prijem))
+            cm.Parameters.AddWithValue("@Kurz", iKurz)
+            cm.Parameters.AddWithValue("@ID", ID)
+            cm.ExecuteNonQuery()
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Exit Sub
+        Finally
+            Core.NETCore.Database.Close(cm)
+        End Try
+        Select Case Otevrit(ID, Typ, True)
+            Case DialogResult.OK
+                PoZmene()
+            Case DialogResult.Retry
+                PoZmene()
+                Pridat(Typ)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Otevre polozku ID v editoru jejiho typu Typ (jak ho editor zapisuje do DOKLADY_Polozky.ID_Typ)
+    ''' s udaji dokladu, novou (Novy) nebo ulozenou, a vrati, jak byl zavren; typ bez editoru vrati None.
+    ''' </summary>
+    Private Function Otevrit(ByVal ID As Integer, ByVal Typ As Integer, ByVal Novy As Boolean) As DialogResult
+        Dim frm As Form
+        Select Case Typ
+            Case 1 ' zbozi
+                frm = New Polozka_Zbozi(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeBezDPH, False, iJeDobropis,
+                                        iTypZobrazeni, False, "", False, -1, False, 0, iExRateDivide)
+            Case 2 ' sluzba
+                frm = New Polozka_Sluzba(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeDobropis, iJeBezDPH, iTypZobrazeni, False, "", iExRateDivide)
+            Case 4 ' zaloha
+                frm = New Polozka_Zaloha(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iTypZobrazeni, False, "", iExRateDivide)
+            Case 7 ' ostatni
+                frm = New Polozka_Ostatni(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeDobropis, iJeBezDPH, iTypZobrazeni, False, "", iExRateDivide)
+            Case 15 ' sleva
+                frm = New Polozka_Sleva(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeBezDPH, iTypZobrazeni, False, "", iExRateDivide)
+            Case 999 ' korekce (zaokrouhleni)
+                frm = New Polozka_Korekce(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeBezDPH, iTypZobrazeni, False, "", iExRateDivide)
+                ' MISTO PRO h009b: majetek (Polozka_Majetek, ID_Typ 3), spotreba (Polozka_Spotreba,
+                ' ePolozkaPrijatePohybu.Slozka_Sluzby), cenina (Polozka_Cenina, Typy_Dokladu.CenovaNezadano),
+                ' priplatek (Polozka_ASTPriplatek, TypPolozky.NormalniBezNakladu) a zbozi se seriovymi
+                ' cisly (Polozka_ZboziSN): Case s typem, jak ho editor zapisuje, a druh v PridatDruhy.
+            Case Else
+                Return DialogResult.None
+        End Select
+        Using frm
+            Return frm.ShowDialog()
+        End Using
+    End Function
 
     ''' <summary>Polozky z objednavek dodavatele (ImportObjednavek).</summary>
     Public Sub BeginImport_Objednavky()

@@ -6,26 +6,6 @@ Imports Core.NETCore.Ciselniky
 Partial Public Class Polozka_Sluzba
     Inherits Ixleza.Controls.IForm
 
-    Friend WithEvents AX_ObchodniPripad1 As Core.AX_ObchodniPripad
-    Friend WithEvents nmDPHProcenta As Ixleza.Controls.INumericEditor
-    Friend WithEvents nmeMnozstvi As Ixleza.Controls.INumericEditor
-    Public WithEvents cboSazbaDPH As Infragistics.Win.UltraWinEditors.UltraComboEditor
-    Public WithEvents cboMJednotky As Infragistics.Win.UltraWinEditors.UltraComboEditor
-    Friend WithEvents TxtPoznamka As Ixleza.Controls.ITextEditor
-
-    ''' <summary> True pokud se pøidává, false pokud se edituje </summary>
-    Dim AddNewMode As Boolean
-
-
-    ''' <summary> Kurz mìny ve které se pøijímá </summary>
-    Dim iKurz As Double
-
-    Dim iIDKontakt As Integer
-    Dim iID As Integer
-
-    Dim iJeBezDPH As Boolean
-    Dim iJeDobropis As Boolean
-
 #Region "Metody"
 
     ''' <summary> Naète informace o položce </summary>

@@ -9,13 +9,7 @@ Imports Core
 Partial Public Class Polozka_Sluzba
     Inherits Ixleza.Controls.IForm
 
-    Friend WithEvents txeZakukaDo As Ixleza.Controls.ITextEditor
-
 #Region "Funkce"
-
-    Private iIDMenaCizi As Integer
-    Private iIDDoklad As Integer
-    Private iTypZobrazeni As Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek
 
     '   Ulozi polozku
     Private Sub Ulozit()

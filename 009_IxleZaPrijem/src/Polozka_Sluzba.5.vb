@@ -5,12 +5,6 @@ Imports System.Reflection.Assembly
 Partial Public Class Polozka_Sluzba
     Inherits Ixleza.Controls.IForm
 
-    Private Loaded As Boolean
-    ''' <summary>
-    ''' Selects whether iKurz multiplies or divides when converting between foreign and home values.
-    ''' </summary>
-    Dim iDivide As Boolean
-
 #Region "Events"
     Private Sub AX_SerialNum1_event_ItemsCountChange(ByVal Items As Integer)
         Try

@@ -234,7 +234,7 @@ Public Class Polozka_Zaloha
 
             CommandText = CommandText & "Poznamka=@Poznamka, "
             ' The note is cut to its first 100 characters.
-            cmd.Parameters.AddWithValue("@Poznamka", Left(TxtPoznamka.Text & "", 100))
+            cmd.Parameters.AddWithValue("@Poznamka", Strings.Left(TxtPoznamka.Text & "", 100))
 
             CommandText = CommandText & "AST_Zaloha_Dodano=0, "
 

@@ -17,6 +17,9 @@ Public Class AX_ObchodniPripad
         CisloNazev = 6
         CC_TT = 7
         OnlyButtons = LabeButtons
+        Text = 8
+        Text_Cislo = 9
+        StandartxP3only = 10
     End Enum
 
     Friend WithEvents LblPripad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

@@ -70,6 +70,20 @@ Namespace NETCore.Doklady.Prijate.Enums
     ' Jak je jmenuje editor polozky zbozi prijateho dokladu (009 Polozka_Zbozi).
     Knihy = Doklady
     Mnozstvi_MJ_Cena_MJ_Cena_Celkem = Vse
+    ' Jak je jmenuji editory ostatnich polozek prijatych dokladu (009 Polozka_Sluzba, Polozka_Ostatni,
+    ' Polozka_Sleva, Polozka_Zaloha, Polozka_Korekce): polozky dokladu (ID_Doklad), dodaciho listu
+    ' (ID_DodaciList), vychozi hodnota pred konstruktorem.
+    Zavazky = Doklady
+    Vydane_faktury = Doklady
+    Prijemka = Doklady
+    Prijaty_doklad = Doklady
+    DokladFaktura = Doklady
+    Prijem = DodaciListy
+    Vydane_sklad = DodaciListy
+    dlPrijate = DodaciListy
+    Vychozi = Vse
+    CeleCeny = Vse
+    TypIS = Vse
 End Enum
 
     ''' <summary>Jak se prijaty doklad otevre (PCLDoklady.Open): normalne, nebo se v okne dodaciho
