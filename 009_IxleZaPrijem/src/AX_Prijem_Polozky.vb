@@ -38,7 +38,7 @@ Public Class AX_Prijem_Polozky
     ''' <summary>Druhy nabidky mnPridat: text a typ (DOKLADY_Polozky.ID_Typ), jak ho zapisuje editor druhu.</summary>
     Private Sub PridatDruhy()
         For Each Druh In {("Zboží", 1), ("Služba", 2), ("Ostatní", 7), ("Sleva", 15), ("Záloha", 4), ("Korekce (zaokrouhlení)", 999)}
-            mnPridat.Items.Add(New ToolStripMenuItem(Druh.Item1) With {.Name = "mnPridat_" & Druh.Item2, .Tag = Druh.Item2})
+            mnPridat.Items.Add(New ToolStripMenuItem(Druh.Item1, Nothing, AddressOf mnPridat_Click) With {.Name = "mnPridat_" & Druh.Item2, .Tag = Druh.Item2})
         Next
         ' MISTO PRO h009b: majetek, spotreba, cenina, priplatek a zbozi se seriovymi cisly (viz Otevrit).
     End Sub
@@ -95,15 +95,14 @@ Public Class AX_Prijem_Polozky
         mnPridat.Show(Grd, Grd.PointToClient(Cursor.Position))
     End Sub
 
-    Private Sub mnPridat_ItemClicked(ByVal sender As Object, ByVal e As ToolStripItemClickedEventArgs) Handles mnPridat.ItemClicked
-        mnPridat.Close()
-        Pridat(CInt(e.ClickedItem.Tag))
+    Private Sub mnPridat_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Pridat(CInt(CType(sender, ToolStripItem).Tag))
     End Sub
 
     ''' <summary>
     ''' Prida polozku druhu Typ (DOKLADY_Polozky.ID_Typ): zalozi jeji radek (NewID) s dokladem, typem,
-    ''' smerem prijem a kurzem a otevre ho v editoru toho druhu v rezimu pridani. Editor radek ulozi,
-    ''' pri Storno ho smaze; Opakovat ulozi a prida dalsi polozku tehoz druhu.
+    ''' smerem prijem a kurzem a otevre ho v editoru toho druhu v rezimu pridani. Editor radek ulozi
+    ''' (OK; Opakovat ulozi a prida dalsi polozku tehoz druhu); neulozeny radek se smaze.
     ''' </summary>
     Public Sub Pridat(ByVal Typ As Integer)
         Dim ID As Integer = Core.NETCore.Database.NewID("DOKLADY_Polozky")
@@ -127,6 +126,10 @@ Public Class AX_Prijem_Polozky
             Case DialogResult.Retry
                 PoZmene()
                 Pridat(Typ)
+            Case Else
+                ' Neulozena nova polozka: Storno ji v editoru smaze; editor zavreny jinak (pod Mono i po
+                ' odmitnutem OK) ji necha, proto se smaze zde.
+                Core.NETCore.Database.DeleteRecord("DOKLADY_Polozky", ID, False, "")
         End Select
     End Sub
 
