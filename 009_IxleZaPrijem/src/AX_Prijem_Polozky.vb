@@ -4,7 +4,9 @@ Imports Core.NETCore.Doklady.Prijate.Enums
 ''' Polozky prijateho dokladu (faktury, zalohy, dodaciho listu: DOKLADY_Polozky s ID_Doklad), jak
 ''' je ukazuji okna Doklad, Doklad_Zaloha a DodaciList: produkt, mnozstvi a ceny. Nacist ji plni
 ''' pro doklad s jeho kurzem, menami a dodavatelem; importy polozek (z objednavek, ze souboru,
-''' carovym kodem) a prevod chyb ji znovu nactou a vyvolaji OnEdit s poctem polozek.
+''' carovym kodem) a prevod chyb ji znovu nactou a vyvolaji OnEdit s poctem polozek. Polozku otevre
+''' v editoru jejiho typu a polozky dalsich druhu (sluzba, ostatni, sleva, zaloha, korekce) pridava
+''' jejich editory (nabidka mnPridat).
 ''' </summary>
 Public Class AX_Prijem_Polozky
     Inherits System.Windows.Forms.UserControl
