@@ -36,6 +36,11 @@ Public Class Translator
         End Get
     End Property
 
+    ''' <summary>Text čísla IDString, jako LocalizedString (AX_SerialNum_Item: záhlaví sloupce čísla).</summary>
+    Public Shared Function GetString(ByVal IDString As Integer) As String
+        Return LocalizedString(IDString)
+    End Function
+
     ''' <summary>Nastaví Text ovládacím prvkům kontejneru, jejichž Tag nese "&lt;LS:n#&gt;".</summary>
     Public Shared Sub TranslateContainer(ByVal container As Control)
         Try
