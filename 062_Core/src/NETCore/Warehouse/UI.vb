@@ -102,5 +102,26 @@ Partial Public Class UI
         End Try
         Return Result
     End Function
+
+    ''' <summary>ID prevodu (DOKLADY_Prevody), jehoz prijemkou je doklad IDPrijemka; -1 bez prevodu.</summary>
+    Public Shared Function IDPrevoduKPrijemce(ByVal IDPrijemka As Integer) As Integer
+        Return IDPrevoduKDokladu("ID_Prijemka", IDPrijemka)
+    End Function
+
+    ''' <summary>ID prevodu (DOKLADY_Prevody), jehoz vydejkou je doklad IDVydejka; -1 bez prevodu.</summary>
+    Public Shared Function IDPrevoduKVydejce(ByVal IDVydejka As Integer) As Integer
+        Return IDPrevoduKDokladu("ID_Vydejka", IDVydejka)
+    End Function
+
+    Private Shared Function IDPrevoduKDokladu(ByVal Sloupec As String, ByVal IDDoklad As Integer) As Integer
+        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM DOKLADY_Prevody WHERE " & Sloupec & "=@ID ORDER BY ID", Database.Connection)
+        Try
+            cm.Parameters.AddWithValue("@ID", IDDoklad)
+            Dim o As Object = cm.ExecuteScalar
+            Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+        Finally
+            Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace
