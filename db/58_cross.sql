@@ -114,3 +114,9 @@ INSERT INTO CROSS_CIS_TypyVyrobcu (ID, Nazev) VALUES (2, N'Výrobce dílů')
 INSERT INTO CROSS_CIS_TypyVyrobcu (ID, Nazev) VALUES (3, N'Ostatní')
 SET IDENTITY_INSERT CROSS_CIS_TypyVyrobcu OFF
 GO
+
+-- The rights of the cross numbers list (Core AccessRightManager.enmAccessRightType; Export is 268).
+INSERT INTO UZIVATELE_Opravneni_Seznam (ID, Nazev, ID_Level) VALUES (4721, N'Cross - odstranit čísla', 1)
+INSERT INTO UZIVATELE_Opravneni_Seznam (ID, Nazev, ID_Level) VALUES (4722, N'Cross - odstranit spojení', 1)
+INSERT INTO UZIVATELE_Opravneni_Seznam (ID, Nazev, ID_Level) VALUES (4723, N'Cross - upravit čísla', 1)
+GO

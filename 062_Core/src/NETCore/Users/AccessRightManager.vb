@@ -10,6 +10,18 @@ Public Class AccessRightManager
     End Enum
 
     ''' <summary>
+    ''' Prava seznamu cisel Cross (057 Synaptic_Cross). Export je pravo exportu seznamu (268, jak ho
+    ''' overuje prehled pristupu); ostatni cisla nejsou v zadnem souboru, jsou zde zvolena a jejich
+    ''' radky jsou v UZIVATELE_Opravneni_Seznam (db/58_cross.sql).
+    ''' </summary>
+    Public Enum enmAccessRightType
+        Export = 268
+        OdstranitCisla = 4721
+        OdstranitSpojeni = 4722
+        EditovatCisla = 4723
+    End Enum
+
+    ''' <summary>
     ''' True, kdyz je prihlaseny uzivatel supervisor nebo ma pravo IDOpravneni povoleno
     ''' (Authorized=1). Bez prava se s Zprava=True zobrazi hlaseni.
     ''' </summary>
