@@ -741,6 +741,15 @@ Namespace Infragistics.Win.UltraWinEditors
                 Items.Add(f.Name)
             Next
         End Sub
+        ''' <summary>Nazev vybraneho pisma (text editoru).</summary>
+        Public Property Value As Object
+            Get
+                Return Text
+            End Get
+            Set(value As Object)
+                Text = value & ""
+            End Set
+        End Property
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
