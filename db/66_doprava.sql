@@ -129,11 +129,38 @@ GO
 ALTER TABLE PRINT_Report ADD UsePrintServer int NULL
 GO
 
--- One transport to send loading lists by (the transports' editor is not in the build), and the
--- number series of loading lists.
+-- One transport to send loading lists by, and the number series of loading lists.
 SET IDENTITY_INSERT DOPRAVA_CIS_SeznamDoprav ON
 INSERT INTO DOPRAVA_CIS_SeznamDoprav (ID, NazevDopravy, Popis, Tisknout_Slozenku, DotazNa_CarovyKod) VALUES (1, N'Vlastní doprava', N'Rozvoz vlastními vozy', 0, 0)
 SET IDENTITY_INSERT DOPRAVA_CIS_SeznamDoprav OFF
 GO
 INSERT INTO DOKLADY_CiselneRady (DruhDokladu, Predpona, PocetMist, Posledni) VALUES (800001, N'NL', 6, 0)
+GO
+
+-- The carriers' export (FrmExport, Core.Doprava.Info): per carrier (Core.Doprava.Enums.Dopravci) its
+-- customer and client numbers, e-mail, FTP and web service sending, the Czech Post sender number and
+-- the export counter. No row: nothing is sent.
+CREATE TABLE DOPRAVA_Export_Dopravci (
+    ID_Dopravce int PRIMARY KEY,
+    CustID nvarchar(50) NULL,
+    ClientNumber nvarchar(50) NULL,
+    SendMail int NULL,
+    SendMail_Adr nvarchar(255) NULL,
+    SendMail_Predmet nvarchar(255) NULL,
+    SendMail_Text nvarchar(2000) NULL,
+    FtpSend int NULL,
+    FtpSend_Server nvarchar(255) NULL,
+    FtpSend_User nvarchar(100) NULL,
+    FtpSend_Password nvarchar(100) NULL,
+    FtpSend_RemoteDirectory nvarchar(255) NULL,
+    WebServiceSend int NULL,
+    WebServiceURL nvarchar(255) NULL,
+    CisloPodavatele nvarchar(20) NULL,
+    CisloExportu int NULL
+)
+GO
+
+-- A service's price from the supplier's price list (1) or from the price levels (0): the transport's
+-- automatic items (Synaptic_Vydej_Sluzba) and the service's prices (022 Synaptic_Sluzby_Ceny).
+ALTER TABLE SKLAD_Produkty ADD Cena_IndividualniNastaveni int NULL
 GO

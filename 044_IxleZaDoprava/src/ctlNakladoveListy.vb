@@ -764,9 +764,8 @@ Public Class ctlNakladoveListy
                 frm.Nacist()
                 frm.ShowDialog()
             Case "Export_Spec"
-                ' FrmExport (the carriers' export files) is out of the build until Core holds its exporter.
-                'Dim frmE As New FrmExport(Grd)
-                'frmE.ShowDialog()
+                Dim frmE As New FrmExport(Grd)
+                frmE.ShowDialog()
             Case "Vazba"
                 Core.NETCore.Doklady.UniversalController.Open(Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & ""))
             Case "Print_NaklListy"

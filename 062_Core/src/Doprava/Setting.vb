@@ -34,5 +34,15 @@ Public Class Setting
     Public Shared Function TisknoutStitek(ByVal IDDoprava As Integer) As Boolean
         Return NETCore.Dopravy.Doprava.Cislo("Tisknout_Stitek", IDDoprava, 0) = 1
     End Function
+
+    ''' <summary>Slozka, do ktere export zasilek (044 FrmExport) navrhuje soubor (Z_SYSTEM_GLOBAL_SETTING 300044001).</summary>
+    Public Shared Function DefaultExportFolder() As String
+        Dim cm As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=300044001", NETCore.Database.Connection)
+        Try
+            Return Trim(cm.ExecuteScalar & "")
+        Finally
+            NETCore.Database.Close(cm)
+        End Try
+    End Function
 End Class
 End Namespace

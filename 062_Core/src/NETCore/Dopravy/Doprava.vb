@@ -94,5 +94,51 @@ Public Class Doprava
         End Try
     End Function
 
+    ''' <summary>
+    ''' Podaci soubory Ceske posty: cislo podavatele dopravce (DOPRAVA_Export_Dopravci.CisloPodavatele,
+    ''' typ podavatele a petimistne cislo, napr. "156234") a pocitadlo exportu, z nichz 044 FrmExport
+    ''' sklada nazev souboru.
+    ''' </summary>
+    Public Class CzechPost
+        Public Class CzechPostFileName
+            Public TypPodavatele As String = ""
+            ''' <summary>Prvni a druha cislice cisla podavatele.</summary>
+            Public CisloPodavatele1_2 As String = ""
+            ''' <summary>Treti az pata cislice cisla podavatele.</summary>
+            Public CisloPodavatele3_5 As String = ""
+        End Class
+
+        ''' <summary>Rozdeli uplne cislo podavatele (typ, pak pet cislic) na casti nazvu souboru.</summary>
+        Public Shared Function GetCzechPostExportFileName(ByVal CisloPodavatele As String) As CzechPostFileName
+            Dim c As String = Trim(CisloPodavatele & "")
+            Return New CzechPostFileName With {.TypPodavatele = Left(c, 1), .CisloPodavatele1_2 = Mid(c & "   ", 2, 2).Trim, .CisloPodavatele3_5 = Mid(c & "    ", 4, 3).Trim}
+        End Function
+
+        ''' <summary>Uplne cislo podavatele dopravce.</summary>
+        Public Shared Function GetCzechPostCisloPodavatele_Kompletni(ByVal Dopravce As Integer) As String
+            Dim cm As New SqlCommand("SELECT CisloPodavatele FROM DOPRAVA_Export_Dopravci WHERE ID_Dopravce=@ID", Database.Connection)
+            Try
+                cm.Parameters.AddWithValue("@ID", Dopravce)
+                Return Trim(cm.ExecuteScalar & "")
+            Finally
+                Database.Close(cm)
+            End Try
+        End Function
+
+        ''' <summary>Dalsi cislo podaciho souboru dopravce.</summary>
+        Public Shared Function GetExportNextNumber(ByVal Dopravce As Integer) As Integer
+            Return Global.Core.Doprava.Info.DalsiCisloExportu(Dopravce)
+        End Function
+    End Class
+
+    ''' <summary>Obchodni balik Ceske posty.</summary>
+    Public Class CzechPost_DR
+        Inherits CzechPost
+    End Class
+
+    ''' <summary>EMS Ceske posty (prevod, dobirka).</summary>
+    Public Class CzechPost_EMS
+        Inherits CzechPost
+    End Class
 End Class
 End Namespace

@@ -38,6 +38,28 @@ Public Class Ftpclient
         End Try
     End Function
 
+    ''' <summary>
+    ''' Nahraje soubor Soubor na server Server (port 21) do slozky RemoteDir pod jeho jmenem; False,
+    ''' kdyz se prihlaseni nebo nahrani nepodari.
+    ''' </summary>
+    Public Shared Function SendFileViaFtp(ByVal Server As String, ByVal Login As String, ByVal Password As String, ByVal Soubor As String, ByVal RemoteDir As String) As Boolean
+        Dim ftp As New Ftpclient
+        If Not ftp.ConnectToServer(Server, 21, 0, Login, Password) Then Return False
+        Try
+            Dim q As FtpWebRequest = ftp.Pozadavek(Trim(RemoteDir & "").Trim("/"c) & "/" & System.IO.Path.GetFileName(Soubor), WebRequestMethods.Ftp.UploadFile)
+            Using f As System.IO.FileStream = System.IO.File.OpenRead(Soubor), s As System.IO.Stream = q.GetRequestStream
+                f.CopyTo(s)
+            End Using
+            Using r As FtpWebResponse = CType(q.GetResponse, FtpWebResponse)
+            End Using
+            Return True
+        Catch ex As Exception
+            Return False
+        Finally
+            ftp.CloseConnection()
+        End Try
+    End Function
+
     Public Sub CloseConnection()
         iServer = ""
     End Sub
