@@ -27,6 +27,7 @@ Public Class DopravaTests
         Value("DELETE FROM OBROLIN_PrintSpooler WHERE ReportName=N'Nákladový list test'; DELETE FROM PRINT_Report WHERE Nazev=N'Nákladový list test'")
         Value("DELETE FROM DOKLADY WHERE Cislo_Dokladu=N'FV-NL-1'; DELETE FROM DOPRAVA_CIS_SeznamDoprav WHERE NazevDopravy=N'Kurýr s kódem'")
         Value("DELETE FROM DOPRAVA_NakladoveListy WHERE Prijemce_NazevFirmy=N'" & Prijemce & "'")
+        Value("DELETE FROM DOPRAVA_Export_Dopravci WHERE ID_Dopravce=10; DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=300044001")
     End Sub
 
 #Region "Helpers"
@@ -207,6 +208,25 @@ Public Class DopravaTests
                                                                  End Sub)
             Assert.Single(Texts)
             Assert.Equal("4711", Value("SELECT EAN_Dynamic FROM DOPRAVA_NakladoveListy WHERE ID=@ID", ID))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub NAKLISTY_ExportSpecProposesTheCarriersFileAndSaysItsFormatIsNotAvailable()
+        Value("INSERT INTO DOPRAVA_Export_Dopravci (ID_Dopravce, CisloPodavatele, CisloExportu) VALUES (10, N'156234', 6)")
+        Value("INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (300044001, N'C:\Export')")
+        Using F = Open()
+            Dim Soubor As String = ""
+            ' Czech Post's file is named from the sender number and the next export number; PPL's
+            ' format is shown by no file, so its export says it is not available.
+            Dim Texts = Dialogs(Sub() Tool(F, "Export_Spec"), Sub(Dlg)
+                                                                  Dim Format = Find(Of UltraComboEditor)(Dlg, "Cbo_Format")
+                                                                  Format.Value = Core.Doprava.Enums.Dopravci.CzechPost_DR
+                                                                  Soubor = Find(Of Control)(Dlg, "TxtUmisteni").Text
+                                                                  Format.Value = Core.Doprava.Enums.Dopravci.PPL
+                                                                  Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                                                              End Sub, Answer(DialogResult.OK))
+            Assert.Equal("C:\Export\k1007234.t56", Soubor)
+            Assert.Contains("PPL není k dispozici", Texts(1))
         End Using
     End Sub
 End Class
