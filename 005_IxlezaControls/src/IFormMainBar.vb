@@ -898,6 +898,10 @@ Public Class IFormMainBar
         IncludingToday = 1
         Week = 2
         OneWeek = 2
+        Now = 1
+        Months_1 = 3
+        ThirtyDays = 3
+        Custom = 0
         SevenDays = 2
         NextMonth = 3
         MonthBeginning = 20

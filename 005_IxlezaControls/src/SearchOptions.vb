@@ -43,6 +43,8 @@ Public Enum SearchOptions
     Empty = StartWith
     Normal = StartWith
     Classic = StartWith
+    BeginWith = StartWith
+    Text = StartWith
     Simple = StartWith
     Search = StartWith
     SearchAll = StartWith

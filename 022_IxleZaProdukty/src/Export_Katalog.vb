@@ -74,13 +74,13 @@ Public Class Export_Katalog
 
     Private Sub BtnExport_Click(sender As System.Object, e As System.EventArgs) Handles BtnExport.Click
         ' The export starts only after the user confirms.
-        If (UI.MsgboxTranslated("Spustit export ?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes) Then
+        If (Ixleza.Controls.UI.MsgboxTranslated("Spustit export ?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes) Then
             Export()
         End If
     End Sub
 
     Private Sub Export()
-        Dim fsFile As IO.StreamWriter = Nothing
+        Dim fsFile As System.IO.StreamWriter = Nothing
 
         Dim command As New SqlCommand
         command.Connection = NETCore.Database.Connection
@@ -109,7 +109,7 @@ Public Class Export_Katalog
 
                 ' False overwrites an existing file. Encoding.UTF8 writes a byte order mark at the
                 ' start.
-                fsFile = New IO.StreamWriter(txtFilePath.Text, False, System.Text.Encoding.UTF8)
+                fsFile = New System.IO.StreamWriter(txtFilePath.Text, False, System.Text.Encoding.UTF8)
 
                 Dim Delimiter As String = ";"
 
@@ -149,7 +149,7 @@ Public Class Export_Katalog
                 MainForm.GetNew.RaiseProgress()
 
                 ' Konec Exportu
-                UI.MsgboxTranslated("Export dokončen.", MsgBoxStyle.OkOnly, Nothing, "")
+                Ixleza.Controls.UI.MsgboxTranslated("Export dokončen.", MsgBoxStyle.OkOnly, Nothing, "")
 
             Catch ex As Exception
 

@@ -110,7 +110,7 @@ Public Class Export_Obrazky
                             If chkOnlyXML.Checked = False Then
                                 ' If the name is already taken, a GUID name is used, and the same
                                 ' name goes into the list so the row matches the saved file.
-                                If IO.File.Exists(txtDir.Text & "\" & Image.Nazev & "." & Image.Pripona) Then
+                                If System.IO.File.Exists(txtDir.Text & "\" & Image.Nazev & "." & Image.Pripona) Then
                                     Image.Nazev = Guid.NewGuid.ToString
                                 End If
                                 Image.Image.Save(txtDir.Text & "\" & Image.Nazev & "." & Image.Pripona)
@@ -157,7 +157,7 @@ Public Class Export_Obrazky
                             If rs.Read Then
                                 Dim Image As BinaryImagesProducts.ImageInfo = BinaryImagesProducts.Image(rs("ID"))
                                 If chkOnlyXML.Checked = False Then
-                                    If IO.File.Exists(txtDir.Text & "\" & Image.Nazev & "." & Image.Pripona) Then
+                                    If System.IO.File.Exists(txtDir.Text & "\" & Image.Nazev & "." & Image.Pripona) Then
                                         Image.Nazev = Guid.NewGuid.ToString
                                     End If
                                     Image.Image.Save(txtDir.Text & "\" & Image.Nazev & "." & Image.Pripona)

@@ -19,5 +19,7 @@ Public Enum InterfaceTypes
     Win = Standard
     Client = Standard
     ClientApp = Standard
+    ''' <summary>Sprava (jak ho jmenuje export obrazku 022, Export_Obrazky).</summary>
+    JOB_Administration = 42
 End Enum
 End Namespace

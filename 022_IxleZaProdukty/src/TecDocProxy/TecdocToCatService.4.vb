@@ -4,11 +4,7 @@ Option Explicit On
 
 Namespace TecDocProxy
     
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="TecdocToCat", [Namespace]:="http://webservice-cs.tecdoc.net/pegasus-2-0/services/TecdocToCat"),  _
-     System.Xml.Serialization.SoapIncludeAttribute(GetType(AxisConfigurationsRecord)),  _
+    <System.Xml.Serialization.SoapIncludeAttribute(GetType(AxisConfigurationsRecord)),  _
      System.Xml.Serialization.SoapIncludeAttribute(GetType(AxleBrakeSizesRecord)),  _
      System.Xml.Serialization.SoapIncludeAttribute(GetType(AxleByCarIdRecord)),  _
      System.Xml.Serialization.SoapIncludeAttribute(GetType(AxleByIdsRecord)),  _

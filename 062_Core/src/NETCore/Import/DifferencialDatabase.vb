@@ -88,7 +88,7 @@ Public Class DifferencialDatabase
     ''' </summary>
     Public Class InsertBatch
         Private ReadOnly Velikost As Integer
-        Private ReadOnly Radky As New List(Of Object())
+        Private ReadOnly Radky As New List(Of KeyValuePair(Of String(), Object()))
         Private Ulozeno As Boolean
 
         Public Sub New(ByVal Velikost As Integer)
@@ -97,7 +97,19 @@ Public Class DifferencialDatabase
 
         ''' <summary>Radek importu zamen: skupina a znacka, jeji zamena (nahrada) se znackou a poznamka.</summary>
         Public Sub AddRow_ImportReplacing(ByVal Overeno As Boolean, ByVal IDSession As Integer, ByVal Skupina As String, ByVal SkupinaZamena As String, ByVal Vyrobce As String, ByVal VyrobceZamena As String, ByVal Poznamka As String)
-            Radky.Add({IDSession, Skupina, SkupinaZamena, Vyrobce, VyrobceZamena, Poznamka, If(Overeno, 1, 0)})
+            Pridat({"IDSession", "Skupina", "Skupina2", "Vyrobce", "Vyrobce2", "Poznamka", "Overeno"}, {IDSession, Skupina, SkupinaZamena, Vyrobce, VyrobceZamena, Poznamka, If(Overeno, 1, 0)})
+        End Sub
+
+        ''' <summary>
+        ''' Radek importu dalsich katalogovych cisel skupiny (TecDocCCNumbers): skupina a znacka, cislo
+        ''' (Kod), ID a znacka v katalogu (IDImport, Znacka), druh cisla Katalog (Rovnocennost) a poznamka.
+        ''' </summary>
+        Public Sub AddRow_ImportTecDocCCNumbers(ByVal Overeno As Boolean, ByVal IDSession As Integer, ByVal Skupina As String, ByVal Vyrobce As String, ByVal TecDocID As Integer, ByVal TecDocCislo As String, ByVal TecDocVyrobce As String, ByVal Poznamka As String, ByVal Katalog As Catalogs.Enums.CatalogTypes)
+            Pridat({"IDSession", "Skupina", "Vyrobce", "IDImport", "Kod", "Znacka", "Poznamka", "Rovnocennost", "Overeno"}, {IDSession, Skupina, Vyrobce, TecDocID, TecDocCislo, TecDocVyrobce, Poznamka, CInt(Katalog), If(Overeno, 1, 0)})
+        End Sub
+
+        Private Sub Pridat(ByVal Sloupce As String(), ByVal Hodnoty As Object())
+            Radky.Add(New KeyValuePair(Of String(), Object())(Sloupce, Hodnoty))
             Ulozeno = False
             If Radky.Count >= Velikost Then CommitAndClear() : Ulozeno = True
         End Sub
@@ -111,10 +123,10 @@ Public Class DifferencialDatabase
 
         Public Sub CommitAndClear()
             For Each r In Radky
-                Dim cm As New SqlCommand("INSERT INTO IMPORT_DiffDatabase (IDSession, Skupina, Skupina2, Vyrobce, Vyrobce2, Poznamka, Overeno) VALUES (@S, @Skupina, @Skupina2, @Vyrobce, @Vyrobce2, @Poznamka, @Overeno)", Database.Connection)
+                Dim cm As New SqlCommand("INSERT INTO IMPORT_DiffDatabase (" & String.Join(", ", r.Key) & ") VALUES (@" & String.Join(", @", r.Key) & ")", Database.Connection)
                 Try
-                    For i As Integer = 0 To 6
-                        cm.Parameters.AddWithValue({"@S", "@Skupina", "@Skupina2", "@Vyrobce", "@Vyrobce2", "@Poznamka", "@Overeno"}(i), r(i))
+                    For i As Integer = 0 To r.Key.Length - 1
+                        cm.Parameters.AddWithValue("@" & r.Key(i), r.Value(i))
                     Next
                     cm.ExecuteNonQuery()
                 Finally

@@ -97,12 +97,15 @@ Public Class Skupina
         End Get
     End Property
 
-    ''' <summary>Sazba DPH skupiny pro partnera (partner bez vlastni sazby ma sazbu skupiny).</summary>
-    Public Overloads Shared ReadOnly Property DPHSazba(ByVal IDSkupina As Integer, ByVal IDPartner As Integer) As Accounting.VAT.SazbaDPH
+    ''' <summary>Sazba DPH skupiny pro partnera (partner bez vlastni sazby ma sazbu skupiny); zapis meni sazbu skupiny (SKLAD_Produkty.ID_SazbaDPH).</summary>
+    Public Overloads Shared Property DPHSazba(ByVal IDSkupina As Integer, ByVal IDPartner As Integer) As Accounting.VAT.SazbaDPH
         Get
             Dim S = Core.[Shared].NETCore.Produkty.Skupina.DPHSazba(IDSkupina)
             Return New Accounting.VAT.SazbaDPH With {.IDSazba = S.IDSazba, .Sazba = S.Sazba}
         End Get
+        Set(ByVal value As Accounting.VAT.SazbaDPH)
+            Zapsat("ID_SazbaDPH", IDSkupina, value.IDSazba)
+        End Set
     End Property
 
     Private Shared Function Hodnota(ByVal Sloupec As String, ByVal IDSkupina As Integer) As Object
