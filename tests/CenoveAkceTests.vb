@@ -37,7 +37,7 @@ Public Class CenoveAkceTests
     End Sub
 
     ''' <summary>Runs Action and acts on each modal window it shows, in turn, with the next of Steps.</summary>
-    Private Shared Sub Dialogs(Action As Action, ParamArray Steps() As Action(Of Form))
+    Friend Shared Sub Dialogs(Action As Action, ParamArray Steps() As Action(Of Form))
         Dim Done As New List(Of Form)
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()

@@ -15,7 +15,7 @@ Imports Core.Login.Enums
 Public Class ProduktyTests
     Implements IDisposable
 
-    Private ReadOnly Soubor As String = System.IO.Path.Combine(System.IO.Path.GetTempPath, "archivace022.csv")
+    Friend Shared ReadOnly Soubor As String = System.IO.Path.Combine(System.IO.Path.GetTempPath, "archivace022.csv")
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
@@ -55,7 +55,7 @@ Public Class ProduktyTests
     ''' Runs the import form F on the file Radky (first line the header): each combo of Sloupce
     ''' ("combo:column") is set to the file's column, each check box or option of Zatrhnout checked.
     ''' </summary>
-    Private Sub Importovat(F As Form, Radky As String, Sloupce As String(), ParamArray Zatrhnout As String())
+    Friend Shared Sub Importovat(F As Form, Radky As String, Sloupce As String(), ParamArray Zatrhnout As String())
         System.IO.File.WriteAllText(Soubor, Radky, Text.Encoding.UTF8)
         Using F
             F.Show()
