@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports Core.NETCore.Database
 
 Partial Public Class Polozka_Majetek
-    Implements Ixleza.Controls.IForm
+    Inherits Ixleza.Controls.IForm
 
 #Region "PROMENNE"
 

@@ -7,6 +7,8 @@ Imports Infragistics.Win.UltraWinEditors
 Imports Infragistics.Win
 
 Imports Core.NETCore.Accounting.VAT
+Imports Core.NETCore.Accounting.VAT.UI
+Imports Core.NETCore.Accounting.UI
 
 Partial Public Class Polozka_Spotreba
     Inherits Ixleza.Controls.IForm

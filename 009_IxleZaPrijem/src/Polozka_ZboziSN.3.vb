@@ -119,7 +119,7 @@ Partial Public Class Polozka_ZboziSN
         End If
         Dim Cena As Double = 0
         If Not iOcenitPravidlem Then
-            Cena = Partneri.Dodavatel.Cenik.Cena(CtlProductGroup1.IDSkupina, iIDKontakt)
+            Cena = NETCore.Partneri.Dodavatel.Cenik.Cena(CtlProductGroup1.IDSkupina, iIDKontakt)
         Else
             Cena = Ceny.Nakupni.Skupinove.GetRCPrice(CtlProductGroup1.IDSkupina, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, iIDPRavidlo, iVzdyPouzitPravidlo, Core.Shared.NETCore.Ceny.Enums.RefferencePriceLevel.NCSk)
             ' This applies the inverse of the conversion in Prepocet_Cizi, so the price can go

@@ -2,6 +2,7 @@ Imports Core
 Imports Core.Shared.NETCore
 
 Imports IxleZa.Core.Globals
+Imports Ixleza.Controls
 
 Partial Public Class Polozka_ZboziSN
     Inherits Ixleza.Controls.IForm

@@ -132,7 +132,7 @@ Partial Public Class Polozka_ZboziSN
 
             'jen pro nepřijaté položky. Pro přijaté to je zbytečné cotbytak uloženo při uzavření formuláře (nastavení vstupu do skladu)
             If iPrijatoNaSklad = False Then
-                Doklad.ItemReservationInfoSave(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, iIDDoklad, iID, Me.CtlProductGroup1.IDSkupina)
+                NETCore.Doklady.Prijate.Doklad.ItemReservationInfoSave(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, iIDDoklad, iID, Me.CtlProductGroup1.IDSkupina)
 
             End If
 

@@ -17,6 +17,8 @@ Public Class AX_ObchodniPripad
         CisloNazev = 6
         CC_TT = 7
         OnlyButtons = LabeButtons
+        ' Jak ho jmenuje editor polozky ceniny (009).
+        Spares = Classic
     End Enum
 
     Friend WithEvents LblPripad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}

@@ -10,5 +10,7 @@ Partial Public Class CoreOld
         DuvodReklamace_Dod = 24
         ''' <summary>Popis zavady reklamace (ciselnik 25).</summary>
         PopisZavady = 25
+        ''' <summary>Merne jednotky (ciselnik 20), jak je jmenuje editor polozky majetku (009).</summary>
+        cntr_Mernajednotka = 20
     End Enum
 End Class

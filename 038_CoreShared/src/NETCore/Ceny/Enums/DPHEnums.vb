@@ -24,6 +24,8 @@ Public Enum RefferencePriceLevel
     PP = SystemDefault
     P1 = 1
     P2 = 2
+    ' Jak ji jmenuje editor polozky zbozi se seriovymi cisly (009): nakupni cena skupiny podle pravidla, jako Polozka_Zbozi (vychozi uroven).
+    NCSk = SystemDefault
 End Enum
 
 ''' <summary>

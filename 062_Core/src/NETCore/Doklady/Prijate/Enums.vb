@@ -70,7 +70,52 @@ Namespace NETCore.Doklady.Prijate.Enums
     ' Jak je jmenuje editor polozky zbozi prijateho dokladu (009 Polozka_Zbozi).
     Knihy = Doklady
     Mnozstvi_MJ_Cena_MJ_Cena_Celkem = Vse
+    ' Jak je jmenuji editory polozek majetku, spotreby, ceniny, priplatku AST a zbozi se seriovymi
+    ' cisly (009): polozky faktury (ID_Doklad), polozky dodaciho listu (ID_DodaciList), vychozi hodnota.
+    PodleFaktur = Doklady
+    Faktura = Doklady
+    DokladPrijate = Doklady
+    PrijatePoDokladech = Doklady
+    PodleDodacichListu = DodaciListy
+    DodaciListPrijate = DodaciListy
+    PrijatePoDL = DodaciListy
+    Standardni = Doklady
+    ZobrazitCizimena = Doklady
+    Reklamace = Doklady
+    Katalog = Doklady
 End Enum
+
+    ''' <summary>Typ polozky prijateho dokladu (DOKLADY_Polozky.ID_Typ), jak ho zapisuje editor priplatku AST (009):
+    ''' polozka s produktem bez nakladu, jako Core.Shared Doklady.Enums.TypPolozky.ASTZaloha_Prijem.</summary>
+    Public Enum TypPolozky
+        NormalniBezNakladu = Global.Core.Shared.Doklady.Enums.TypPolozky.ASTZaloha_Prijem
+    End Enum
+
+    ''' <summary>Typ polozky spotreby (DOKLADY_Polozky.ID_Typ, 009 Polozka_Spotreba), jako Core.Shared Doklady.Enums.TypPolozky.Spotreba.</summary>
+    Public Enum ePolozkaPrijatePohybu
+        Slozka_Sluzby = Global.Core.Shared.Doklady.Enums.TypPolozky.Spotreba
+    End Enum
+
+    ''' <summary>Druh pohybu polozky (DOKLADY_Polozky.ID_DruhPohybu): spotreba ze skladu je vydej; tim se polozka
+    ''' spotreby (typ 4) lisi od zalohy, kterou Polozka_Zaloha zapisuje tez s typem 4 a s prijmem.</summary>
+    Public Enum eDruhPohybuZbozi
+        Prijem = Global.Core.NETCore.Warehouse.Enums.DruhPohybu.Prijem
+        SkladovaSpotreba = Global.Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej
+    End Enum
+
+    ''' <summary>Hodnoty polozky zbozi, jak je zapisuje editor zbozi se seriovymi cisly (009 Polozka_ZboziSN):
+    ''' druh pohybu (ID_DruhPohybu), typ (ID_Typ) a prijem na sklad (PrijmoutNaSklad).</summary>
+    Public Enum DruhPohybuResource
+        Prijem = Global.Core.NETCore.Warehouse.Enums.DruhPohybu.Prijem
+    End Enum
+
+    Public Enum TypZbozi
+        Zbozi = Global.Core.Shared.Doklady.Enums.TypPolozky.Zbozi
+    End Enum
+
+    Public Enum PrijmoutNaSklad
+        Neprijato = 0
+    End Enum
 
     ''' <summary>Jak se prijaty doklad otevre (PCLDoklady.Open): normalne, nebo se v okne dodaciho
     ''' listu hned spusti import polozek z objednavek, ze souboru nebo carovych kodu.</summary>

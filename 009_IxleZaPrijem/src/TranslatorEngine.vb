@@ -1,0 +1,6 @@
+Namespace Global.IxleZa.TranslatorEngine
+    ''' <summary>Texty casti (IxleZa.Prijem.Translator) pod jmenem, jimz je cte editor polozky majetku (POLOZKA_Majetek.4).</summary>
+    Public Class Translator
+        Inherits Global.IxleZa.Prijem.Translator
+    End Class
+End Namespace
