@@ -1,9 +1,17 @@
 -- 009's other item editors of a received document (Polozka_Sluzba, Polozka_Ostatni, Polozka_Sleva,
--- Polozka_Zaloha, Polozka_Korekce): the business case of an item and whether a correction item is a
--- correction (0) or a rounding (1).
+-- Polozka_Zaloha, Polozka_Korekce, Polozka_Majetek, Polozka_Spotreba, Polozka_Cenina,
+-- Polozka_ASTPriplatek, Polozka_ZboziSN): the business case of an item, whether a correction item is
+-- a correction (0) or a rounding (1), and the consumption item's centre (-1: the document's) and
+-- period, which its editor reads when it opens a new item; the accessories of the asset cards that
+-- the asset item editor creates.
 ALTER TABLE DOKLADY_Polozky ADD
     ID_Pripad int NULL,
-    ID_TypKorekce int NULL
+    ID_TypKorekce int NULL,
+    ID_Stredisko int NULL DEFAULT -1,
+    ValidFrom datetime NULL DEFAULT getdate(),
+    ValidTo datetime NULL DEFAULT getdate()
+GO
+ALTER TABLE MAJETEK ADD Prislusenstvi nvarchar(400) NULL
 GO
 -- The VAT rate a new item starts with (038 SettingForSkladProdukty.KartaProduktuDPHSazba, SET_ID 17):
 -- the basic rate (GLOBAL_DPH_Sazby 1).

@@ -5,7 +5,8 @@ Imports Core.NETCore.Doklady.Prijate.Enums
 ''' je ukazuji okna Doklad, Doklad_Zaloha a DodaciList: produkt, mnozstvi a ceny. Nacist ji plni
 ''' pro doklad s jeho kurzem, menami a dodavatelem; importy polozek (z objednavek, ze souboru,
 ''' carovym kodem) a prevod chyb ji znovu nactou a vyvolaji OnEdit s poctem polozek. Polozku otevre
-''' v editoru jejiho typu a polozky dalsich druhu (sluzba, ostatni, sleva, zaloha, korekce) pridava
+''' v editoru jejiho typu a polozky dalsich druhu (sluzba, ostatni, sleva, zaloha, korekce, majetek,
+''' spotreba, cenina, priplatek AST, zbozi se seriovymi cisly) pridava
 ''' jejich editory (nabidka mnPridat).
 ''' </summary>
 Public Class AX_Prijem_Polozky
@@ -37,12 +38,21 @@ Public Class AX_Prijem_Polozky
         PridatDruhy()
     End Sub
 
-    ''' <summary>Druhy nabidky mnPridat: text a typ (DOKLADY_Polozky.ID_Typ), jak ho zapisuje editor druhu.</summary>
+    ''' <summary>
+    ''' Druhy nabidky mnPridat: text, typ (DOKLADY_Polozky.ID_Typ) a druh pohybu, jak je zapisuje editor
+    ''' druhu, a zda jde o zbozi se seriovymi cisly.
+    ''' </summary>
     Private Sub PridatDruhy()
-        For Each Druh In {("Zboží", 1), ("Služba", 2), ("Ostatní", 7), ("Sleva", 15), ("Záloha", 4), ("Korekce (zaokrouhlení)", 999)}
-            mnPridat.Items.Add(New ToolStripMenuItem(Druh.Item1, Nothing, AddressOf mnPridat_Click) With {.Name = "mnPridat_" & Druh.Item2, .Tag = Druh.Item2})
+        Dim Prijem As Integer = eDruhPohybuZbozi.Prijem
+        For Each Druh In {("Zboží", 1, Prijem, False, "1"), ("Služba", 2, Prijem, False, "2"), ("Ostatní", 7, Prijem, False, "7"),
+                          ("Sleva", 15, Prijem, False, "15"), ("Záloha", 4, Prijem, False, "4"), ("Korekce (zaokrouhlení)", 999, Prijem, False, "999"),
+                          ("Majetek", CInt(Core.Shared.Doklady.Enums.TypPolozky.Majetek), Prijem, False, "3"),
+                          ("Spotřeba", CInt(ePolozkaPrijatePohybu.Slozka_Sluzby), CInt(eDruhPohybuZbozi.SkladovaSpotreba), False, "4_Spotreba"),
+                          ("Cenina", CInt(Core.Shared.Doklady.Enums.TypPolozky.Cenina), Prijem, False, "12"),
+                          ("Příplatek AST", CInt(TypPolozky.NormalniBezNakladu), Prijem, False, "10"),
+                          ("Zboží se sériovými čísly", CInt(Core.Shared.Doklady.Enums.TypPolozky.Zbozi), Prijem, True, "1_SN")}
+            mnPridat.Items.Add(New ToolStripMenuItem(Druh.Item1, Nothing, AddressOf mnPridat_Click) With {.Name = "mnPridat_" & Druh.Item5, .Tag = Druh})
         Next
-        ' MISTO PRO h009b: majetek, spotreba, cenina, priplatek a zbozi se seriovymi cisly (viz Otevrit).
     End Sub
 
     ''' <summary>
@@ -68,7 +78,7 @@ Public Class AX_Prijem_Polozky
     ''' <summary>Nacte polozky dokladu do gridu a vrati jejich pocet.</summary>
     Public Function Nacist() As Integer
         Dim cm As New SqlClient.SqlCommand("SELECT DOKLADY_Polozky.ID, DOKLADY_Polozky.ID_Produkt, SKLAD_Produkty.Kod_Zbozi AS Kod, DOKLADY_Polozky.Cizi_Kod, DOKLADY_Polozky.Cizi_Nazev, " &
-                                           "DOKLADY_Polozky.Mnozstvi_Prijem AS Mnozstvi, DOKLADY_Polozky.Cena_MJ_PoSleve, DOKLADY_Polozky.Cena_Celkem_PoSleve, DOKLADY_Polozky.Poznamka, isnull(DOKLADY_Polozky.ID_Typ,1) AS ID_Typ " &
+                                           "DOKLADY_Polozky.Mnozstvi_Prijem AS Mnozstvi, DOKLADY_Polozky.Cena_MJ_PoSleve, DOKLADY_Polozky.Cena_Celkem_PoSleve, DOKLADY_Polozky.Poznamka, isnull(DOKLADY_Polozky.ID_Typ,1) AS ID_Typ, isnull(DOKLADY_Polozky.ID_DruhPohybu,1) AS ID_DruhPohybu " &
                                            "FROM DOKLADY_Polozky LEFT OUTER JOIN SKLAD_Produkty ON DOKLADY_Polozky.ID_Produkt = SKLAD_Produkty.ID " &
                                            "WHERE DOKLADY_Polozky.ID_Doklad = @ID ORDER BY DOKLADY_Polozky.ID", Core.NETCore.Database.Connection)
         cm.Parameters.AddWithValue("@ID", iIDDoklad)
@@ -86,7 +96,7 @@ Public Class AX_Prijem_Polozky
     Private Sub Grd_OnEdit() Handles Grd.OnEdit
         Dim ID As Integer = Grd.SelectedID
         If ID < 1 Then Exit Sub
-        Select Case Otevrit(ID, CInt(Grd.SelectedID("ID_Typ")), False)
+        Select Case Otevrit(ID, CInt(Grd.SelectedID("ID_Typ")), CInt(Grd.SelectedID("ID_DruhPohybu")), NETCore.Produkty.Produkt.EvidovatSerioveCisla(Grd.SelectedID("ID_Produkt")), False)
             Case DialogResult.OK, DialogResult.Retry
                 PoZmene()
         End Select
@@ -98,21 +108,22 @@ Public Class AX_Prijem_Polozky
     End Sub
 
     Private Sub mnPridat_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Pridat(CInt(CType(sender, ToolStripItem).Tag))
+        Dim Druh = CType(CType(sender, ToolStripItem).Tag, (String, Integer, Integer, Boolean, String))
+        Pridat(Druh.Item2, Druh.Item3, Druh.Item4)
     End Sub
 
     ''' <summary>
-    ''' Prida polozku druhu Typ (DOKLADY_Polozky.ID_Typ): zalozi jeji radek (NewID) s dokladem, typem,
-    ''' smerem prijem a kurzem a otevre ho v editoru toho druhu v rezimu pridani. Editor radek ulozi
-    ''' (OK; Opakovat ulozi a prida dalsi polozku tehoz druhu); neulozeny radek se smaze.
+    ''' Prida polozku typu Typ (DOKLADY_Polozky.ID_Typ) s druhem pohybu DruhPohybu: zalozi jeji radek
+    ''' (NewID) s dokladem, typem, pohybem a kurzem a otevre ho v editoru toho druhu v rezimu pridani.
+    ''' Editor radek ulozi (OK; Opakovat ulozi a prida dalsi polozku tehoz druhu); neulozeny radek se smaze.
     ''' </summary>
-    Public Sub Pridat(ByVal Typ As Integer)
+    Public Sub Pridat(ByVal Typ As Integer, ByVal DruhPohybu As Integer, ByVal SerioveCisla As Boolean)
         Dim ID As Integer = Core.NETCore.Database.NewID("DOKLADY_Polozky")
         Dim cm As New SqlClient.SqlCommand("UPDATE DOKLADY_Polozky SET ID_Typ=@Typ, ID_Doklad=@Doklad, ID_DruhPohybu=@Pohyb, Kurz=@Kurz WHERE ID=@ID", Core.NETCore.Database.Connection)
         Try
             cm.Parameters.AddWithValue("@Typ", Typ)
             cm.Parameters.AddWithValue("@Doklad", iIDDoklad)
-            cm.Parameters.AddWithValue("@Pohyb", CInt(Core.NETCore.Enums.DruhPohybu.Prijem))
+            cm.Parameters.AddWithValue("@Pohyb", DruhPohybu)
             cm.Parameters.AddWithValue("@Kurz", iKurz)
             cm.Parameters.AddWithValue("@ID", ID)
             cm.ExecuteNonQuery()
@@ -122,12 +133,12 @@ Public Class AX_Prijem_Polozky
         Finally
             Core.NETCore.Database.Close(cm)
         End Try
-        Select Case Otevrit(ID, Typ, True)
+        Select Case Otevrit(ID, Typ, DruhPohybu, SerioveCisla, True)
             Case DialogResult.OK
                 PoZmene()
             Case DialogResult.Retry
                 PoZmene()
-                Pridat(Typ)
+                Pridat(Typ, DruhPohybu, SerioveCisla)
             Case Else
                 ' Neulozena nova polozka: Storno ji v editoru smaze; editor zavreny jinak (pod Mono i po
                 ' odmitnutem OK) ji necha, proto se smaze zde.
@@ -138,27 +149,39 @@ Public Class AX_Prijem_Polozky
     ''' <summary>
     ''' Otevre polozku ID v editoru jejiho typu Typ (jak ho editor zapisuje do DOKLADY_Polozky.ID_Typ)
     ''' s udaji dokladu, novou (Novy) nebo ulozenou, a vrati, jak byl zavren; typ bez editoru vrati None.
+    ''' Zbozi produktu se seriovymi cisly otevre Polozka_ZboziSN, typ 4 s vydejem spotrebu, jinak zalohu.
     ''' </summary>
-    Private Function Otevrit(ByVal ID As Integer, ByVal Typ As Integer, ByVal Novy As Boolean) As DialogResult
+    Private Function Otevrit(ByVal ID As Integer, ByVal Typ As Integer, ByVal DruhPohybu As Integer, ByVal SerioveCisla As Boolean, ByVal Novy As Boolean) As DialogResult
         Dim frm As Form
         Select Case Typ
             Case 1 ' zbozi
-                frm = New Polozka_Zbozi(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeBezDPH, False, iJeDobropis,
-                                        iTypZobrazeni, False, "", False, -1, False, 0, iExRateDivide)
+                If SerioveCisla Then
+                    frm = New Polozka_ZboziSN(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeBezDPH, False, iJeDobropis,
+                                              iTypZobrazeni, False, "", False, -1, False, 0, iExRateDivide)
+                Else
+                    frm = New Polozka_Zbozi(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeBezDPH, False, iJeDobropis,
+                                            iTypZobrazeni, False, "", False, -1, False, 0, iExRateDivide)
+                End If
             Case 2 ' sluzba
                 frm = New Polozka_Sluzba(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeDobropis, iJeBezDPH, iTypZobrazeni, False, "", iExRateDivide)
-            Case 4 ' zaloha
-                frm = New Polozka_Zaloha(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iTypZobrazeni, False, "", iExRateDivide)
+            Case 3 ' majetek
+                frm = New Polozka_Majetek(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeDobropis, iJeBezDPH, iTypZobrazeni, False, "", iExRateDivide)
+            Case 4 ' spotreba (vydej), zaloha (prijem)
+                If DruhPohybu = eDruhPohybuZbozi.SkladovaSpotreba Then
+                    frm = New Polozka_Spotreba(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeDobropis, iJeBezDPH, iTypZobrazeni, False, "", iExRateDivide)
+                Else
+                    frm = New Polozka_Zaloha(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iTypZobrazeni, False, "", iExRateDivide)
+                End If
             Case 7 ' ostatni
                 frm = New Polozka_Ostatni(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeDobropis, iJeBezDPH, iTypZobrazeni, False, "", iExRateDivide)
+            Case 10 ' priplatek AST
+                frm = New Polozka_ASTPriplatek(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeBezDPH, False, iJeDobropis, iTypZobrazeni, False, "", iExRateDivide)
+            Case 12 ' cenina
+                frm = New Polozka_Cenina(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeDobropis, iJeBezDPH, iTypZobrazeni, False, "", iExRateDivide)
             Case 15 ' sleva
                 frm = New Polozka_Sleva(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeBezDPH, iTypZobrazeni, False, "", iExRateDivide)
             Case 999 ' korekce (zaokrouhleni)
                 frm = New Polozka_Korekce(ID, iIDDoklad, iKurz, iIDMena, iIDMenaCizi, iIDKontakt, Novy, iJeZahranicni, iJeBezDPH, iTypZobrazeni, False, "", iExRateDivide)
-                ' MISTO PRO h009b: majetek (Polozka_Majetek, ID_Typ 3), spotreba (Polozka_Spotreba,
-                ' ePolozkaPrijatePohybu.Slozka_Sluzby), cenina (Polozka_Cenina, Typy_Dokladu.CenovaNezadano),
-                ' priplatek (Polozka_ASTPriplatek, TypPolozky.NormalniBezNakladu) a zbozi se seriovymi
-                ' cisly (Polozka_ZboziSN): Case s typem, jak ho editor zapisuje, a druh v PridatDruhy.
             Case Else
                 Return DialogResult.None
         End Select

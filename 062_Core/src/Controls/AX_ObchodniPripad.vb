@@ -20,6 +20,8 @@ Public Class AX_ObchodniPripad
         Text = 8
         Text_Cislo = 9
         StandartxP3only = 10
+        ' Jak ho jmenuje editor polozky ceniny (009).
+        Spares = Classic
     End Enum
 
     Friend WithEvents LblPripad As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill, .Text = "<není>"}
