@@ -75,14 +75,7 @@ Public Class Translator
     ''' ceske zneni, bez obou prazdny text.
     ''' </summary>
     Public Shared Function LocalizedString(ByVal ID As Integer) As String
-        Dim cm As New SqlCommand("SELECT TOP 1 Text FROM GLOBAL_LocalizedStrings WHERE ID=@ID ORDER BY CASE WHEN Lang=@Lang THEN 0 ELSE 1 END", NETCore.Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@Lang", Ixleza.Controls.TSaver.ActiveLanguage.ToString)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
+        Return Trim(NETCore.Database.Scalar("SELECT TOP 1 Text FROM GLOBAL_LocalizedStrings WHERE ID=@ID ORDER BY CASE WHEN Lang=@Lang THEN 0 ELSE 1 END", "@ID", ID, "@Lang", Ixleza.Controls.TSaver.ActiveLanguage.ToString) & "")
     End Function
 
     ''' <summary>

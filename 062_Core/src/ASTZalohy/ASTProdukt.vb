@@ -4,13 +4,7 @@ Namespace ASTZalohy
 Public Class ASTProdukt
     ''' <summary>Produkt IDProdukt ma kartu zaloh (AST_Karty.IDPodprodukt nebo IDProdukt), prodej se zalohou uctuje.</summary>
     Public Shared Function UctovatZalohu(ByVal IDProdukt As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT count(*) FROM AST_Karty WHERE IDPodprodukt=@ID OR IDProdukt=@ID", NETCore.Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDProdukt)
-            Return CInt(cm.ExecuteScalar) > 0
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
+        Return CInt(NETCore.Database.Scalar("SELECT count(*) FROM AST_Karty WHERE IDPodprodukt=@ID OR IDProdukt=@ID", "@ID", IDProdukt)) > 0
     End Function
 End Class
 End Namespace

@@ -38,14 +38,8 @@ Public Module IO
     End Sub
 
     Private Function ReadReport(ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand("SELECT Report FROM AdvancedReporting_ListOfReports with (nolock) WHERE ID=@ID", Global.Core.NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@ID", ID)
-        Try
-            Dim Data As Object = cm.ExecuteScalar()
-            Return If(Data Is Nothing, DBNull.Value, Data)
-        Finally
-            Global.Core.NETCore.Database.Close(cm)
-        End Try
+        Dim Data As Object = Global.Core.NETCore.Database.Scalar("SELECT Report FROM AdvancedReporting_ListOfReports with (nolock) WHERE ID=@ID", "@ID", ID)
+        Return If(Data Is Nothing, DBNull.Value, Data)
     End Function
 
     Private Sub SetReport(ByVal ID As Integer, ByVal Data As Object)

@@ -89,13 +89,7 @@ Partial Public Class [Global]
     ''' <summary>Hodnota nastaveni SET_ID; chybejici radek se zalozi s hodnotou Vychozi.</summary>
     Private Shared Function Hodnota(ByVal SetID As Integer, ByVal Vychozi As String) As String
         Core.[Shared].Service.VerifySetID(SetID, Vychozi)
-        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@ID", SetID)
-            Return Trim(Cmd.ExecuteScalar & "")
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return Trim(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", SetID) & "")
     End Function
 End Class
 End Namespace

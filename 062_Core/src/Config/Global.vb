@@ -26,15 +26,9 @@ Public Class [Global]
         Public ReadOnly Property DebtPackagesStartDate As Date
             Get
                 Core.[Shared].Service.VerifySetID(100045006, "01.01.2000")
-                Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-                Try
-                    Cmd.Parameters.AddWithValue("@ID", 100045006)
-                    Dim v As String = Trim(Cmd.ExecuteScalar & "")
-                    If IsDate(v) Then Return CDate(v)
-                    Return New Date(2000, 1, 1)
-                Finally
-                    NETCore.Database.Close(Cmd)
-                End Try
+                Dim v As String = Trim(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 100045006) & "")
+                If IsDate(v) Then Return CDate(v)
+                Return New Date(2000, 1, 1)
             End Get
         End Property
         ''' <summary>
@@ -43,15 +37,9 @@ Public Class [Global]
         ''' </summary>
         Public Function RoundStyle(Optional ByVal IDMena As Integer = -1) As Utils.Enums.RoundStyle
             If IDMena < 1 Then IDMena = Setting.SettingForMenaKurz.HlavniObchodniMena
-            Dim Cmd As New SqlCommand("SELECT Val_3 FROM a_Ciselnik WHERE ID=@ID", NETCore.Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@ID", IDMena)
-                Dim f As String = Trim(Cmd.ExecuteScalar & "")
-                Dim Mist As Integer = If(f.Contains("."), f.Length - f.IndexOf(".") - 1, 0)
-                Return CType(Utils.Enums.RoundStyle.Jednotky + Math.Min(Mist, 3), Utils.Enums.RoundStyle)
-            Finally
-                NETCore.Database.Close(Cmd)
-            End Try
+            Dim f As String = Trim(NETCore.Database.Scalar("SELECT Val_3 FROM a_Ciselnik WHERE ID=@ID", "@ID", IDMena) & "")
+            Dim Mist As Integer = If(f.Contains("."), f.Length - f.IndexOf(".") - 1, 0)
+            Return CType(Utils.Enums.RoundStyle.Jednotky + Math.Min(Mist, 3), Utils.Enums.RoundStyle)
         End Function
         ''' <summary>Smer zaokrouhleni castek dokladu v mene IDMena: matematicky.</summary>
         Public Function RoundType(Optional ByVal IDMena As Integer = -1) As Utils.Enums.RoundType
@@ -60,13 +48,7 @@ Public Class [Global]
         ''' <summary>Zakladni splatnost prevodem ve dnech (nastaveni BaseMaturityWireTransfer).</summary>
         Public Shared ReadOnly Property BaseMaturityWT As Integer
             Get
-                Dim cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@ID", Core.NETCore.Database.Connection)
-                Try
-                    cmd.Parameters.AddWithValue("@ID", CLng(InterfaceDefinition.SettingsCodes.BaseMaturityWireTransfer))
-                    Return CInt(Val(cmd.ExecuteScalar & ""))
-                Finally
-                    Core.NETCore.Database.Close(cmd)
-                End Try
+                Return CInt(Val(Core.NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@ID", "@ID", CLng(InterfaceDefinition.SettingsCodes.BaseMaturityWireTransfer)) & ""))
             End Get
         End Property
 
@@ -76,26 +58,14 @@ Public Class [Global]
         ''' </summary>
         Public ReadOnly Property BlockCorrectionWithNonInvoicedItems As Boolean
             Get
-                Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-                Try
-                    Cmd.Parameters.AddWithValue("@ID", 100045010)
-                    Return Val(Cmd.ExecuteScalar & "") <> 0
-                Finally
-                    NETCore.Database.Close(Cmd)
-                End Try
+                Return Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 100045010) & "") <> 0
             End Get
         End Property
 
         ''' <summary>Marze polozky dokladu v %, pod kterou seznam polozek varuje (SET_ID 100045011; chybejici radek = 0, bez varovani).</summary>
         Public ReadOnly Property MarginVerifyPercent As Double
             Get
-                Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-                Try
-                    Cmd.Parameters.AddWithValue("@ID", 100045011)
-                    Return Val(Cmd.ExecuteScalar & "")
-                Finally
-                    NETCore.Database.Close(Cmd)
-                End Try
+                Return Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 100045011) & "")
             End Get
         End Property
 
@@ -106,37 +76,19 @@ Public Class [Global]
         Public ReadOnly Property CorrectionPaymentConfimationType As NETCore.Pokladna.Enums.TypPohybu
             Get
                 Core.[Shared].Service.VerifySetID(CLng(InterfaceDefinition.SettingsCodes.CorrectionPaymentConfimationType), "2")
-                Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-                Try
-                    Cmd.Parameters.AddWithValue("@ID", CLng(InterfaceDefinition.SettingsCodes.CorrectionPaymentConfimationType))
-                    Return CType(If(Val(Cmd.ExecuteScalar & "") = 1, 1, 2), NETCore.Pokladna.Enums.TypPohybu)
-                Finally
-                    NETCore.Database.Close(Cmd)
-                End Try
+                Return CType(If(Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", CLng(InterfaceDefinition.SettingsCodes.CorrectionPaymentConfimationType)) & "") = 1, 1, 2), NETCore.Pokladna.Enums.TypPohybu)
             End Get
         End Property
 
         ''' <summary>Pokladni doklad k uhrade faktury se tiskne (SET_ID 100045012; chybejici radek = ne).</summary>
         Public ReadOnly Property PrintCashVoucher As Boolean
             Get
-                Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-                Try
-                    Cmd.Parameters.AddWithValue("@ID", 100045012)
-                    Return Val(Cmd.ExecuteScalar & "") <> 0
-                Finally
-                    NETCore.Database.Close(Cmd)
-                End Try
+                Return Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 100045012) & "") <> 0
             End Get
         End Property
         ''' <summary>Hodnota globalniho nastaveni SetID (Z_SYSTEM_GLOBAL_SETTING); chybejici radek = 0.</summary>
         Private Function Nastaveni(ByVal SetID As Integer) As Double
-            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@ID", SetID)
-                Return Val(Replace(Cmd.ExecuteScalar & "", ",", "."))
-            Finally
-                NETCore.Database.Close(Cmd)
-            End Try
+            Return Val(Replace(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", SetID) & "", ",", "."))
         End Function
         ''' <summary>Nejvyssi castka paragonu v hotovosti (SET_ID 100045020); 0 bez limitu.</summary>
         Public ReadOnly Property CashDocLimitParagon As Double

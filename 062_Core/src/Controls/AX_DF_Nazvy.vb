@@ -24,13 +24,7 @@ Public Class AX_DF_Nazvy
 
     Private Sub Nacist()
         Dim Tabulka As String = If(iDruh = CoreOld.enums_NazvosloviDruhSeznamu.Vyrobce, "CROSS_Vyrobci", "SKLAD_CIS_Nazvy")
-        Dim dt As New DataTable
-        Dim da As New SqlDataAdapter("SELECT ID, Nazev FROM " & Tabulka & " ORDER BY Nazev", NETCore.Database.Connection)
-        Try
-            da.Fill(dt)
-        Finally
-            NETCore.Database.Close(da)
-        End Try
+        Dim dt As DataTable = NETCore.Database.Tabulka("SELECT ID, Nazev FROM " & Tabulka & " ORDER BY Nazev")
         Grd.DataSource = dt
     End Sub
 End Class

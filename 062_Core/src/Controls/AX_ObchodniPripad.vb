@@ -98,14 +98,8 @@ Public Class AX_ObchodniPripad
     Private Sub Nacist()
         LblPripad.Text = "<není>"
         If iIDPripad > 0 Then
-            Dim cm As New SqlCommand("SELECT Cislo FROM PRIPADY WHERE ID=@ID", NETCore.Database.Connection)
-            cm.Parameters.AddWithValue("@ID", iIDPripad)
-            Try
-                Dim Cislo As Object = cm.ExecuteScalar
-                If Cislo Is Nothing Then iIDPripad = -1 Else LblPripad.Text = Trim(Cislo & "")
-            Finally
-                NETCore.Database.Close(cm)
-            End Try
+            Dim Cislo As Object = NETCore.Database.Scalar("SELECT Cislo FROM PRIPADY WHERE ID=@ID", "@ID", iIDPripad)
+            If Cislo Is Nothing Then iIDPripad = -1 Else LblPripad.Text = Trim(Cislo & "")
         End If
         btnClear.Enabled = iIDPripad > 0 And Not iReadOnly
         BtnGet.Enabled = Not iReadOnly

@@ -40,15 +40,9 @@ Public Class Polozka_Cross
 
     Private Sub Najit()
         Dim Kod As String = Trim(txt_KodZbozi.Text)
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM CROSS_Oem WHERE OEM_Cislo=@Kod ORDER BY ID", NETCore.Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Kod", Kod)
-            Dim o As Object = cm.ExecuteScalar
-            IDCross = If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
-            If iIDCross = -1 Then txt_KodZbozi.Text = Kod
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
+        Dim o As Object = NETCore.Database.Scalar("SELECT TOP 1 ID FROM CROSS_Oem WHERE OEM_Cislo=@Kod ORDER BY ID", "@Kod", Kod)
+        IDCross = If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+        If iIDCross = -1 Then txt_KodZbozi.Text = Kod
     End Sub
 
     Private Sub txt_KodZbozi_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt_KodZbozi.KeyDown

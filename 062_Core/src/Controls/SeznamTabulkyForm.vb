@@ -158,15 +158,7 @@ Public MustInherit Class SeznamTabulkyForm
 
     ''' <summary>Provede prikaz s parametry @p0, @p1 ... a vrati prvni hodnotu vysledku.</summary>
     Protected Shared Function Prikaz(ByVal Sql As String, ParamArray Hodnoty() As Object) As Object
-        Dim cm As New SqlCommand(Sql, NETCore.Database.Connection)
-        Try
-            For i As Integer = 0 To Hodnoty.Length - 1
-                cm.Parameters.AddWithValue("@p" & i, If(Hodnoty(i), DBNull.Value))
-            Next
-            Return cm.ExecuteScalar()
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
+        Return NETCore.Database.Scalar(Sql, NETCore.Database.Poradi("@p", Hodnoty))
     End Function
 
 #Region "Ovladani"

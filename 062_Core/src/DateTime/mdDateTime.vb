@@ -18,16 +18,9 @@ Partial Public Module mdDateTime
 
     ''' <summary>Nazev svatku pripadajiciho na datum; bez svatku Nothing.</summary>
     Public Function GetSvatek(ByVal Datum As Date) As String
-        Dim cm As New SqlCommand("SELECT Nazev FROM KALENDAR_SeznamSvatku WHERE Mesic=@Mesic AND Den=@Den", Core.NETCore.Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Mesic", Datum.Month)
-            cm.Parameters.AddWithValue("@Den", Datum.Day)
-            Dim Nazev As Object = cm.ExecuteScalar()
-            If Nazev Is Nothing Then Return Nothing
-            Return Nazev & ""
-        Finally
-            Core.NETCore.Database.Close(cm)
-        End Try
+        Dim Nazev As Object = Core.NETCore.Database.Scalar("SELECT Nazev FROM KALENDAR_SeznamSvatku WHERE Mesic=@Mesic AND Den=@Den", "@Mesic", Datum.Month, "@Den", Datum.Day)
+        If Nazev Is Nothing Then Return Nothing
+        Return Nazev & ""
     End Function
 
     ''' <summary>Datum a cas z textu; text, ktery neni datem, vraci prazdne datum (Nothing).</summary>

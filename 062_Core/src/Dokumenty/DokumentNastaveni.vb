@@ -30,13 +30,7 @@ Public MustInherit Class DokumentNastaveni
 
     ''' <summary>Načte uložený text do editoru.</summary>
     Public Sub Nacist()
-        Dim cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@ID", Core.NETCore.Database.Connection)
-        Try
-            cmd.Parameters.AddWithValue("@ID", Kod)
-            Editor.DocumentHTML = cmd.ExecuteScalar() & ""
-        Finally
-            Core.NETCore.Database.Close(cmd)
-        End Try
+        Editor.DocumentHTML = Core.NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@ID", "@ID", Kod) & ""
     End Sub
 
     ''' <summary>Uloží text z editoru; chybějící řádek nastavení založí.</summary>

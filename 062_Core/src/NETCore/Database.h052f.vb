@@ -41,24 +41,11 @@ Partial Public Class Database
         End Property
 
         Private Shared Function Cist(ByVal ID As Integer, ByVal Tabulka As Table, ByVal Sloupec As String) As Object
-            Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM " & Nazev(Tabulka) & " WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Return cm.ExecuteScalar
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Database.Scalar("SELECT " & Sloupec & " FROM " & Nazev(Tabulka) & " WHERE ID=@ID", "@ID", ID)
         End Function
 
         Private Shared Sub Zapsat(ByVal ID As Integer, ByVal Tabulka As Table, ByVal Sloupec As String, ByVal Hodnota As Object)
-            Dim cm As New SqlCommand("UPDATE " & Nazev(Tabulka) & " SET " & Sloupec & "=@H WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@H", Hodnota)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE " & Nazev(Tabulka) & " SET " & Sloupec & "=@H WHERE ID=@ID", "@H", Hodnota, "@ID", ID)
         End Sub
     End Class
 End Class

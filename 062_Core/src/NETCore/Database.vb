@@ -46,5 +46,59 @@ Public Class Database
             End Try
         End Get
     End Property
+
+    ''' <summary>
+    ''' Prikaz Sql na spojeni Connection; Parametry jsou dvojice jmeno, hodnota ("@ID", ID, ...),
+    ''' hodnota Nothing jde jako NULL. Ctou a zapisuji jim Scalar, Execute a Tabulka.
+    ''' </summary>
+    Public Shared Function Prikaz(ByVal Sql As String, ByVal ParamArray Parametry() As Object) As SqlCommand
+        Dim cm As New SqlCommand(Sql, Connection)
+        For i As Integer = 0 To Parametry.Length - 2 Step 2
+            cm.Parameters.AddWithValue(CStr(Parametry(i)), If(Parametry(i + 1), DBNull.Value))
+        Next
+        Return cm
+    End Function
+
+    ''' <summary>Prvni hodnota dotazu Sql s parametry (viz Prikaz); prikaz se zavre.</summary>
+    Public Shared Function Scalar(ByVal Sql As String, ByVal ParamArray Parametry() As Object) As Object
+        Dim cm As SqlCommand = Prikaz(Sql, Parametry)
+        Try
+            Return cm.ExecuteScalar
+        Finally
+            Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Provede prikaz Sql s parametry (viz Prikaz), vraci pocet dotcenych radku; prikaz se zavre.</summary>
+    Public Shared Function Execute(ByVal Sql As String, ByVal ParamArray Parametry() As Object) As Integer
+        Dim cm As SqlCommand = Prikaz(Sql, Parametry)
+        Try
+            Return cm.ExecuteNonQuery
+        Finally
+            Close(cm)
+        End Try
+    End Function
+
+    ''' <summary>Radky dotazu Sql s parametry (viz Prikaz); prikaz se zavre.</summary>
+    Public Shared Function Tabulka(ByVal Sql As String, ByVal ParamArray Parametry() As Object) As DataTable
+        Dim t As New DataTable
+        Dim a As New SqlDataAdapter(Prikaz(Sql, Parametry))
+        Try
+            a.Fill(t)
+        Finally
+            Close(a)
+        End Try
+        Return t
+    End Function
+
+    ''' <summary>Hodnoty jako dvojice Predpona &amp; 0, Hodnoty(0), Predpona &amp; 1, ... (@P0, @P1, ...) pro Prikaz, Scalar, Execute a Tabulka.</summary>
+    Public Shared Function Poradi(ByVal Predpona As String, ByVal Hodnoty() As Object) As Object()
+        Dim p(Hodnoty.Length * 2 - 1) As Object
+        For i As Integer = 0 To Hodnoty.Length - 1
+            p(2 * i) = Predpona & i
+            p(2 * i + 1) = Hodnoty(i)
+        Next
+        Return p
+    End Function
 End Class
 End Namespace

@@ -33,16 +33,7 @@ Public Class UI
     ''' </summary>
     Public Shared Function RequestDialNumber(ByVal Line As Integer, ByVal Number As String, ByVal IDPartner As Integer) As Boolean
         If Line < 0 Then Return False
-        Dim Cmd As New SqlCommand("INSERT INTO PHONE_DialRequests (Line, Number, ID_Partner, ID_Uzivatel, Datum) VALUES (@Line, @Number, @Partner, @User, getdate())", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@Line", Line)
-            Cmd.Parameters.AddWithValue("@Number", Number & "")
-            Cmd.Parameters.AddWithValue("@Partner", IDPartner)
-            Cmd.Parameters.AddWithValue("@User", CurrentConnection.mdCurrent.User.ID)
-            Return Cmd.ExecuteNonQuery() > 0
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return NETCore.Database.Execute("INSERT INTO PHONE_DialRequests (Line, Number, ID_Partner, ID_Uzivatel, Datum) VALUES (@Line, @Number, @Partner, @User, getdate())", "@Line", Line, "@Number", Number & "", "@Partner", IDPartner, "@User", CurrentConnection.mdCurrent.User.ID) > 0
     End Function
     ''' <summary>Linka smi odposlouchavat hovory jinych linek (NETCOM_PhoneLines.CanListen).</summary>
     Public Shared Function CanListen(ByVal Line As Integer) As Boolean
@@ -61,13 +52,7 @@ Public Class UI
 
     Private Shared Function LinePermission(ByVal Line As Integer, ByVal Column As String) As Boolean
         If Line < 0 Then Return False
-        Dim Cmd As New SqlCommand("SELECT ISNULL(" & Column & ",0) FROM NETCOM_PhoneLines WHERE ID=@Line", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@Line", Line)
-            Return Val(Cmd.ExecuteScalar & "") = 1
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return Val(NETCore.Database.Scalar("SELECT ISNULL(" & Column & ",0) FROM NETCOM_PhoneLines WHERE ID=@Line", "@Line", Line) & "") = 1
     End Function
 
     ''' <summary>Pozadavek, aby linka Line odposlouchavala hovor na klapce Target (PHONE_CallRequests).</summary>
@@ -93,16 +78,7 @@ Public Class UI
     ''' <summary>Zapise pozadavek pro pomocny server ustredny; bez linky (-1) nic.</summary>
     Private Shared Function RequestCall(ByVal Line As Integer, ByVal Target As String, ByVal Request As String) As Boolean
         If Line < 0 Then Return False
-        Dim Cmd As New SqlCommand("INSERT INTO PHONE_CallRequests (Line, Target, Request, ID_Uzivatel, Datum) VALUES (@Line, @Target, @Request, @User, getdate())", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@Line", Line)
-            Cmd.Parameters.AddWithValue("@Target", Target & "")
-            Cmd.Parameters.AddWithValue("@Request", Request)
-            Cmd.Parameters.AddWithValue("@User", CurrentConnection.mdCurrent.User.ID)
-            Return Cmd.ExecuteNonQuery() > 0
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return NETCore.Database.Execute("INSERT INTO PHONE_CallRequests (Line, Target, Request, ID_Uzivatel, Datum) VALUES (@Line, @Target, @Request, @User, getdate())", "@Line", Line, "@Target", Target & "", "@Request", Request, "@User", CurrentConnection.mdCurrent.User.ID) > 0
     End Function
 End Class
 End Namespace

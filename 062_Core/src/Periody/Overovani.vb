@@ -7,14 +7,7 @@ Public Class Overovani
 
     ''' <summary>Leží datum v uzamčeném měsíci?</summary>
     Public Shared Function Uzamceno(ByVal Datum As Date) As Boolean
-        Dim cmd As New SqlCommand("SELECT count(*) FROM PERIODY_Uzamceni WHERE Rok=@Rok AND Mesic=@Mesic", Core.NETCore.Database.Connection)
-        Try
-            cmd.Parameters.AddWithValue("@Rok", Datum.Year)
-            cmd.Parameters.AddWithValue("@Mesic", Datum.Month)
-            Return CInt(cmd.ExecuteScalar()) > 0
-        Finally
-            Core.NETCore.Database.Close(cmd)
-        End Try
+        Return CInt(Core.NETCore.Database.Scalar("SELECT count(*) FROM PERIODY_Uzamceni WHERE Rok=@Rok AND Mesic=@Mesic", "@Rok", Datum.Year, "@Mesic", Datum.Month)) > 0
     End Function
 
     ''' <summary>Leží datum dokladu v uzamčeném měsíci? Doklad bez data uzamčen není.</summary>
@@ -49,13 +42,7 @@ Public Class Overovani
 
     ''' <summary>Uzamkne doklad po exportu do účetnictví (DOKLADY.Uzamceno), dál se nemění.</summary>
     Public Shared Sub Lock(ByVal IDDoklad As Integer)
-        Dim cmd As New SqlCommand("UPDATE DOKLADY SET Uzamceno=1 WHERE ID=@ID", Core.NETCore.Database.Connection)
-        Try
-            cmd.Parameters.AddWithValue("@ID", IDDoklad)
-            cmd.ExecuteNonQuery()
-        Finally
-            Core.NETCore.Database.Close(cmd)
-        End Try
+        Core.NETCore.Database.Execute("UPDATE DOKLADY SET Uzamceno=1 WHERE ID=@ID", "@ID", IDDoklad)
     End Sub
 End Class
 End Namespace

@@ -18,13 +18,7 @@ End Module
 Partial Module UI
     ''' <summary>Nazev tiskopisu IDReport (PRINT_Report.Nazev); prazdny, kdyz neni.</summary>
     Public Function GetTiskopisNazev(ByVal IDReport As Integer) As String
-        Dim cm As New SqlCommand("SELECT Nazev FROM PRINT_Report WHERE ID=@ID", Global.Core.NETCore.Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDReport)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            Global.Core.NETCore.Database.Close(cm)
-        End Try
+        Return Trim(Global.Core.NETCore.Database.Scalar("SELECT Nazev FROM PRINT_Report WHERE ID=@ID", "@ID", IDReport) & "")
     End Function
 End Module
 End Namespace

@@ -11,14 +11,8 @@ Public Class ReportSetting
     ''' bez nastaveni Default.
     ''' </summary>
     Public Shared Function UsePrintServer(ByVal IDReport As Integer) As PrinterUseTCPServer
-        Dim cm As New SqlCommand("SELECT UsePrintServer FROM PRINT_Report WHERE ID=@ID", Global.Core.NETCore.Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDReport)
-            Dim r As Object = cm.ExecuteScalar
-            Return If(r Is Nothing OrElse IsDBNull(r), PrinterUseTCPServer.Default, CType(CInt(r), PrinterUseTCPServer))
-        Finally
-            Global.Core.NETCore.Database.Close(cm)
-        End Try
+        Dim r As Object = Global.Core.NETCore.Database.Scalar("SELECT UsePrintServer FROM PRINT_Report WHERE ID=@ID", "@ID", IDReport)
+        Return If(r Is Nothing OrElse IsDBNull(r), PrinterUseTCPServer.Default, CType(CInt(r), PrinterUseTCPServer))
     End Function
 End Class
 End Namespace

@@ -131,17 +131,7 @@ Public Module UI
         GetList_Quality(Kvalita, CType(CInt(Val(S.Quality)), Quality))
         GetList_PaperSource(Zdroj, CType(CInt(Val(S.PaperSource)), PrintPaperSource))
         If F.ShowDialog() <> DialogResult.OK Then Exit Sub
-        Dim cm As New SqlCommand("UPDATE PRINT_Report SET Default_Printer=@Printer, Copies=@Copies, Quality=@Quality, PaperSource=@PaperSource WHERE ID=@ID", Global.Core.NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@Printer", If(Tiskarna.Value, "") & "")
-        cm.Parameters.AddWithValue("@Copies", CInt(Kopie.Value))
-        cm.Parameters.AddWithValue("@Quality", If(Kvalita.Value, "") & "")
-        cm.Parameters.AddWithValue("@PaperSource", If(Zdroj.Value, "") & "")
-        cm.Parameters.AddWithValue("@ID", IDReport)
-        Try
-            cm.ExecuteNonQuery()
-        Finally
-            Global.Core.NETCore.Database.Close(cm)
-        End Try
+        Global.Core.NETCore.Database.Execute("UPDATE PRINT_Report SET Default_Printer=@Printer, Copies=@Copies, Quality=@Quality, PaperSource=@PaperSource WHERE ID=@ID", "@Printer", If(Tiskarna.Value, "") & "", "@Copies", CInt(Kopie.Value), "@Quality", If(Kvalita.Value, "") & "", "@PaperSource", If(Zdroj.Value, "") & "", "@ID", IDReport)
     End Sub
 
     Private Sub FillEnum(ByVal Combo As UltraComboEditor, ByVal EnumType As Type, ByVal Selected As Integer)

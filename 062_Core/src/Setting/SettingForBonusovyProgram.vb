@@ -6,13 +6,7 @@ Namespace Setting
 Public Class SettingForBonusovyProgram
 
     Private Shared Function Value(ByVal ID As Integer) As Double
-        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@ID", ID)
-            Return Val(Cmd.ExecuteScalar & "")
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", ID) & "")
     End Function
 
     Public Shared ReadOnly Property HodnotaBoduProFaktury() As Double

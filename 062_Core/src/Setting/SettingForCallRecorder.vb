@@ -23,13 +23,7 @@ Public Class SettingForCallRecorder
     End Property
 
     Private Shared Function Value(ByVal SetID As Integer) As String
-        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@ID", SetID)
-            Return Trim(Cmd.ExecuteScalar & "")
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return Trim(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", SetID) & "")
     End Function
 End Class
 End Namespace

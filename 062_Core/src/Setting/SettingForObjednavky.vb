@@ -7,13 +7,7 @@ Namespace Setting
 Public Class SettingForObjednavky
 
     Private Shared Function Hodnota(ByVal ID As Integer) As String
-        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@ID", ID)
-            Return Cmd.ExecuteScalar & ""
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", ID) & ""
     End Function
 
     ''' <summary>Pocet dni, po ktere je prijata objednavka platna pro realizaci.</summary>

@@ -8,13 +8,7 @@ Public Class SettingForPBX
     ''' </summary>
     Public Shared ReadOnly Property UsedPBXInterfaceType() As NETCore.Hardware.PBX.PBXInterfaceType
         Get
-            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@ID", 200002001)
-                Return CInt(Val(Cmd.ExecuteScalar & ""))
-            Finally
-                NETCore.Database.Close(Cmd)
-            End Try
+            Return CInt(Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 200002001) & ""))
         End Get
     End Property
 End Class

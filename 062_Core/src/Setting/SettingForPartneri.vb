@@ -6,13 +6,7 @@ Namespace Setting
 Public Class SettingForPartneri
 
     Private Shared Function Flag(ByVal ID As Integer) As Boolean
-        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@ID", ID)
-            Return Val(Cmd.ExecuteScalar & "") = 1
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", ID) & "") = 1
     End Function
 
     Public Shared ReadOnly Property UserAsOwner() As Boolean

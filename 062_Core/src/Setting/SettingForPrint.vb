@@ -37,25 +37,13 @@ Public Class SettingForPrint
     ''' </summary>
     Public Shared ReadOnly Property FiskalPrintStandartniPokladniDoklad() As Boolean
         Get
-            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", Global.Core.NETCore.Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@ID", 100017001)
-                Return Val(Cmd.ExecuteScalar & "") <> 0
-            Finally
-                Global.Core.NETCore.Database.Close(Cmd)
-            End Try
+            Return Val(Global.Core.NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 100017001) & "") <> 0
         End Get
     End Property
 
 
     Private Shared Function GlobalniHodnota(ByVal ID As Integer) As String
-        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", Global.Core.NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@ID", ID)
-            Return Cmd.ExecuteScalar & ""
-        Finally
-            Global.Core.NETCore.Database.Close(Cmd)
-        End Try
+        Return Global.Core.NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", ID) & ""
     End Function
 
     ''' <summary>Doklady se smi posilat e-mailem (SET_ID 100018001; chybejici radek = ne).</summary>

@@ -58,14 +58,8 @@ Namespace Setting
         End Property
 
         Private Shared Function Sklad(ByVal ID As Integer) As Integer
-            Dim Cmd As New SqlClient.SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@ID", ID)
-                Dim Hodnota As Integer = CInt(Val(Cmd.ExecuteScalar & ""))
-                Return If(Hodnota > 0, Hodnota, -1)
-            Finally
-                NETCore.Database.Close(Cmd)
-            End Try
+            Dim Hodnota As Integer = CInt(Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", ID) & ""))
+            Return If(Hodnota > 0, Hodnota, -1)
         End Function
 
         ''' <summary>Adresa provozovny IDProvozovna je stejna jako adresa sidla (PROVOZOVNY.ADR_JakoSidlo).</summary>

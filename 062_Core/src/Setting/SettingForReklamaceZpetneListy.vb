@@ -9,15 +9,9 @@ Public Class SettingForReklamaceZpetneListy
     ''' </summary>
     Public Shared ReadOnly Property RCPravidloProOdkup As Integer
         Get
-            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", Global.Core.NETCore.Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@ID", 100027001)
-                Dim v As String = Cmd.ExecuteScalar & ""
-                If v = "" Then Return -1
-                Return CInt(Val(v))
-            Finally
-                Global.Core.NETCore.Database.Close(Cmd)
-            End Try
+            Dim v As String = Global.Core.NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 100027001) & ""
+            If v = "" Then Return -1
+            Return CInt(Val(v))
         End Get
     End Property
 End Class

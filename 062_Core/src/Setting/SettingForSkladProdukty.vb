@@ -99,13 +99,7 @@ Public Class SettingForSkladProdukty
     End Property
 
     Private Shared Function Value(ByVal ID As Integer) As String
-        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@ID", ID)
-            Return Trim(Cmd.ExecuteScalar & "")
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return Trim(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", ID) & "")
     End Function
 
     ''' <summary>Prepis cen produktu skladem pri prepoctu ceniku (radek 200013003).</summary>

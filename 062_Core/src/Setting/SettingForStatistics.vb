@@ -8,13 +8,7 @@ Public Class SettingForStatistics
     ''' </summary>
     Public Shared ReadOnly Property ShowSpecialStatisticSalesOfGoodsPL() As Boolean
         Get
-            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@ID", 300041001)
-                Return Val(Cmd.ExecuteScalar & "") = 1
-            Finally
-                NETCore.Database.Close(Cmd)
-            End Try
+            Return Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 300041001) & "") = 1
         End Get
     End Property
 End Class

@@ -44,13 +44,7 @@ Public Class SettingForTecDoc
 
     Private Shared Function Value(ByVal SetID As Integer, ByVal DefaultValue As String) As String
         Core.[Shared].Service.VerifySetID(SetID, DefaultValue)
-        Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@ID", SetID)
-            Return Trim(Cmd.ExecuteScalar & "")
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return Trim(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", SetID) & "")
     End Function
 End Class
 End Namespace

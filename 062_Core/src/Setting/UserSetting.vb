@@ -24,21 +24,14 @@ Public Class UserSetting
     Public Shared Property ZobrazeniCenNahrad As NastaveniZobrazeniCenNahrad
         Get
             Dim r As New NastaveniZobrazeniCenNahrad
-            Dim cm As New SqlCommand("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", NETCore.Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", SETID_ZobrazeniCenNahrad)
-                cm.Parameters.AddWithValue("@User", CurrentConnection.mdCurrent.User.ID)
-                Dim v As String = cm.ExecuteScalar & ""
-                If v.Length = 8 Then
-                    r.Valid = True
-                    r.ViewBuyPrices = v(0) = "1"c : r.ViewSelPrices = v(1) = "1"c
-                    r.ViewPrices_BezDPH = v(2) = "1"c : r.ViewPrices_BezDPH_PoSleve = v(3) = "1"c
-                    r.ViewPrices_Priplatky = v(4) = "1"c : r.ViewPrices_Sleva = v(5) = "1"c
-                    r.ViewPrices_VcetneDPH = v(6) = "1"c : r.ViewPrices_VcetneDPH_PoSleve = v(7) = "1"c
-                End If
-            Finally
-                NETCore.Database.Close(cm)
-            End Try
+            Dim v As String = NETCore.Database.Scalar("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", "@ID", SETID_ZobrazeniCenNahrad, "@User", CurrentConnection.mdCurrent.User.ID) & ""
+            If v.Length = 8 Then
+                r.Valid = True
+                r.ViewBuyPrices = v(0) = "1"c : r.ViewSelPrices = v(1) = "1"c
+                r.ViewPrices_BezDPH = v(2) = "1"c : r.ViewPrices_BezDPH_PoSleve = v(3) = "1"c
+                r.ViewPrices_Priplatky = v(4) = "1"c : r.ViewPrices_Sleva = v(5) = "1"c
+                r.ViewPrices_VcetneDPH = v(6) = "1"c : r.ViewPrices_VcetneDPH_PoSleve = v(7) = "1"c
+            End If
             Return r
         End Get
         Set(ByVal value As NastaveniZobrazeniCenNahrad)
@@ -46,15 +39,7 @@ Public Class UserSetting
                                                        value.ViewPrices_Priplatky, value.ViewPrices_Sleva, value.ViewPrices_VcetneDPH, value.ViewPrices_VcetneDPH_PoSleve}
                                             Select If(b, "1", "0"))
             Core.[Shared].Service.VerifySetID(SETID_ZobrazeniCenNahrad, CurrentConnection.mdCurrent.User.ID, v)
-            Dim cm As New SqlCommand("UPDATE GLOBAL_Setting_User SET SET_VALUE=@Hodnota WHERE SET_ID=@ID AND SET_IDUser=@User", NETCore.Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Hodnota", v)
-                cm.Parameters.AddWithValue("@ID", SETID_ZobrazeniCenNahrad)
-                cm.Parameters.AddWithValue("@User", CurrentConnection.mdCurrent.User.ID)
-                cm.ExecuteNonQuery()
-            Finally
-                NETCore.Database.Close(cm)
-            End Try
+            NETCore.Database.Execute("UPDATE GLOBAL_Setting_User SET SET_VALUE=@Hodnota WHERE SET_ID=@ID AND SET_IDUser=@User", "@Hodnota", v, "@ID", SETID_ZobrazeniCenNahrad, "@User", CurrentConnection.mdCurrent.User.ID)
         End Set
     End Property
 End Class

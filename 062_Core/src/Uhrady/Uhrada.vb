@@ -11,17 +11,7 @@ Namespace Uhrady
         ''' </summary>
         Public Shared Function CreateByImport(ByVal IDDoklad As Integer, ByVal Castka As Double, ByVal Datum As Date, ByVal IsCizi As Boolean, ByVal Reversed As Boolean) As Integer
             Dim Cizi As Boolean = IsCizi OrElse Reversed
-            Dim cmd As New SqlCommand("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka, Castka_Cizi, Castka_Uhrady) VALUES (@ID_Doklad, @Datum, @Castka, @Castka_Cizi, @Castka_Uhrady); SELECT SCOPE_IDENTITY()", Core.NETCore.Database.Connection)
-            Try
-                cmd.Parameters.AddWithValue("@ID_Doklad", IDDoklad)
-                cmd.Parameters.AddWithValue("@Datum", Datum)
-                cmd.Parameters.AddWithValue("@Castka", If(Cizi, 0, Castka))
-                cmd.Parameters.AddWithValue("@Castka_Cizi", If(Cizi, Castka, 0))
-                cmd.Parameters.AddWithValue("@Castka_Uhrady", Castka)
-                Return CInt(cmd.ExecuteScalar)
-            Finally
-                Core.NETCore.Database.Close(cmd)
-            End Try
+            Return CInt(Core.NETCore.Database.Scalar("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka, Castka_Cizi, Castka_Uhrady) VALUES (@ID_Doklad, @Datum, @Castka, @Castka_Cizi, @Castka_Uhrady); SELECT SCOPE_IDENTITY()", "@ID_Doklad", IDDoklad, "@Datum", Datum, "@Castka", If(Cizi, 0, Castka), "@Castka_Cizi", If(Cizi, Castka, 0), "@Castka_Uhrady", Castka))
         End Function
 
     

@@ -159,24 +159,12 @@ Public Class File
     ''' </summary>
     Public Sub Delete(ByVal ID As Integer)
         Protokol(ID, Akce.Odstraneni)
-        Dim cm As New SqlCommand("IF EXISTS (SELECT ID FROM FILES WHERE ID=@ID AND isnull(Deleted,0)=1) DELETE FROM FILES WHERE ID=@ID ELSE UPDATE FILES SET Deleted=1 WHERE ID=@ID", Core.NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@ID", ID)
-        Try
-            cm.ExecuteNonQuery()
-        Finally
-            Core.NETCore.Database.Close(cm)
-        End Try
+        Core.NETCore.Database.Execute("IF EXISTS (SELECT ID FROM FILES WHERE ID=@ID AND isnull(Deleted,0)=1) DELETE FROM FILES WHERE ID=@ID ELSE UPDATE FILES SET Deleted=1 WHERE ID=@ID", "@ID", ID)
     End Sub
 
     ''' <summary>Vrati do souboru obsah ze zalohy (FILES_BackUp.ID).</summary>
     Public Shared Sub RestoreFile(ByVal IDBackUp As Integer)
-        Dim cm As New SqlCommand("UPDATE FILES SET F_Data=(SELECT F_Data FROM FILES_BackUp WHERE ID=@ID), F_Velikost=(SELECT datalength(F_Data) FROM FILES_BackUp WHERE ID=@ID), Datum_Update=getdate() WHERE ID=(SELECT ID_File FROM FILES_BackUp WHERE ID=@ID)", Core.NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@ID", IDBackUp)
-        Try
-            cm.ExecuteNonQuery()
-        Finally
-            Core.NETCore.Database.Close(cm)
-        End Try
+        Core.NETCore.Database.Execute("UPDATE FILES SET F_Data=(SELECT F_Data FROM FILES_BackUp WHERE ID=@ID), F_Velikost=(SELECT datalength(F_Data) FROM FILES_BackUp WHERE ID=@ID), Datum_Update=getdate() WHERE ID=(SELECT ID_File FROM FILES_BackUp WHERE ID=@ID)", "@ID", IDBackUp)
     End Sub
 #End Region
 
@@ -246,15 +234,7 @@ Public Class File
     End Enum
 
     Private Shared Sub Protokol(ByVal ID As Integer, ByVal IDAkce As Akce)
-        Dim cm As New SqlCommand("INSERT INTO FILES_Protokol (ID_File, ID_Akce, ID_Uzivatel, Datum) VALUES (@ID, @Akce, @Uzivatel, getdate())", Core.NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@ID", ID)
-        cm.Parameters.AddWithValue("@Akce", CInt(IDAkce))
-        cm.Parameters.AddWithValue("@Uzivatel", Core.CurrentConnection.mdCurrent.User.ID)
-        Try
-            cm.ExecuteNonQuery()
-        Finally
-            Core.NETCore.Database.Close(cm)
-        End Try
+        Core.NETCore.Database.Execute("INSERT INTO FILES_Protokol (ID_File, ID_Akce, ID_Uzivatel, Datum) VALUES (@ID, @Akce, @Uzivatel, getdate())", "@ID", ID, "@Akce", CInt(IDAkce), "@Uzivatel", Core.CurrentConnection.mdCurrent.User.ID)
     End Sub
 #End Region
 End Class

@@ -5,13 +5,7 @@ Partial Public Class BonusPoints
 
     ''' <summary>Body partnera k dispozici: pripsane bez cerpanych.</summary>
     Public Shared Function AvailablePoints(ByVal IDPartner As Integer) As Double
-        Dim cm As New SqlCommand("SELECT (SELECT isnull(SUM(Points),0) FROM SYSTEM_Kontakty_BonusPoints WHERE ID_Partner=@ID) - (SELECT isnull(SUM(Points),0) FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner=@ID)", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDPartner)
-            Return Val(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT (SELECT isnull(SUM(Points),0) FROM SYSTEM_Kontakty_BonusPoints WHERE ID_Partner=@ID) - (SELECT isnull(SUM(Points),0) FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner=@ID)", "@ID", IDPartner) & "")
     End Function
 
     ''' <summary>Cerpani Points bodu odberatele dokladu IDDoklad polozkou IDPolozka (sleva, prodej za body).</summary>
@@ -33,13 +27,7 @@ Partial Public Class BonusPoints
 
     ''' <summary>Odstrani cerpani bodu polozkou dokladu IDPolozka.</summary>
     Public Shared Sub RemoveUsedPointsByDocumentItemID(ByVal IDPolozka As Integer)
-        Dim cm As New SqlCommand("DELETE FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID_DocumentItem=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDPolozka)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID_DocumentItem=@ID", "@ID", IDPolozka)
     End Sub
 
     ''' <summary>

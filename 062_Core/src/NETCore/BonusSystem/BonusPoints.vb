@@ -24,14 +24,8 @@ Public Class BonusPoints
 
     ''' <summary>Doklad, ke kteremu patri cerpani ID; -1, kdyz zadny.</summary>
     Public Shared Function DocumentConnectionID(ByVal IDUsing As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT ID_Document FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDUsing)
-            Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
-            Return If(v > 0, v, -1)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Integer = CInt(Val(Database.Scalar("SELECT ID_Document FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID=@ID", "@ID", IDUsing) & ""))
+        Return If(v > 0, v, -1)
     End Function
 
     ''' <summary>True, kdyz cerpani ID vzniklo z dokladu (nelze je menit rucne).</summary>
@@ -41,24 +35,12 @@ Public Class BonusPoints
 
     ''' <summary>Odstrani cerpani ID.</summary>
     Public Shared Sub RemoveUsedPointsByID(ByVal IDUsing As Integer)
-        Dim cm As New SqlCommand("DELETE FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDUsing)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID=@ID", "@ID", IDUsing)
     End Sub
 
     ''' <summary>Odstrani vsechny body a cerpani partnera.</summary>
     Public Shared Sub RemovePointsByIDPartner(ByVal IDPartner As Integer)
-        Dim cm As New SqlCommand("DELETE FROM SYSTEM_Kontakty_BonusPoints WHERE ID_Partner=@ID; DELETE FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDPartner)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM SYSTEM_Kontakty_BonusPoints WHERE ID_Partner=@ID; DELETE FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner=@ID", "@ID", IDPartner)
     End Sub
 
     ''' <summary>
@@ -102,17 +84,7 @@ Public Class BonusPoints
     ''' Pripise partnerovi pocatecni body ke dni Datum (zadane rucne, bez dokladu: ID_Document -1).
     ''' </summary>
     Public Shared Sub AddStartPoints(ByVal IDPartner As Integer, ByVal Points As Integer, ByVal Datum As Date)
-        Dim cm As New SqlCommand("INSERT INTO SYSTEM_Kontakty_BonusPoints (ID_Partner, Points, Date, InfoText, UserID, ID_Document) VALUES (@ID, @Points, @Date, @Info, @User, -1)", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDPartner)
-            cm.Parameters.AddWithValue("@Points", Points)
-            cm.Parameters.AddWithValue("@Date", Datum)
-            cm.Parameters.AddWithValue("@Info", Ixleza.Controls.TSaver.TranslateObject("Počáteční stav"))
-            cm.Parameters.AddWithValue("@User", CurrentConnection.mdCurrent.User.ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("INSERT INTO SYSTEM_Kontakty_BonusPoints (ID_Partner, Points, Date, InfoText, UserID, ID_Document) VALUES (@ID, @Points, @Date, @Info, @User, -1)", "@ID", IDPartner, "@Points", Points, "@Date", Datum, "@Info", Ixleza.Controls.TSaver.TranslateObject("Počáteční stav"), "@User", CurrentConnection.mdCurrent.User.ID)
     End Sub
 
 End Class

@@ -11,15 +11,7 @@ Public Class Tools
     Private Const SloupceCeny As String = "ID_Kontakt, ID_Hladina, ID_Skupina, ID_Skupina_Typ, ID_Area, Rabat_Procenta, Rabat_Procenta_Min, Rabat_Eshop, Marze_Procenta, Marze_Procenta_Min, ValidTo"
 
     Private Shared Function Provest(ByVal Sql As String, ByVal IDBackup As Integer, Optional ByVal Popis As String = "") As Object
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@B", IDBackup)
-            cm.Parameters.AddWithValue("@U", CurrentConnection.mdCurrent.User.ID)
-            cm.Parameters.AddWithValue("@P", Popis & "")
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar(Sql, "@B", IDBackup, "@U", CurrentConnection.mdCurrent.User.ID, "@P", Popis & "")
     End Function
 
     ''' <summary>Ulozi celou cenovou politiku do nove zalohy s popisem Popis. Vraci True, kdyz se zaloha ulozila.</summary>

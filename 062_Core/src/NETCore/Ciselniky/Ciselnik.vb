@@ -54,16 +54,9 @@ Public Class Ciselnik
             Case Core.Enums.MetodaHledani.Konci : Vzor = "%" & Text
             Case Else : Vzor = "%" & Text & "%"
         End Select
-        Dim cm As New SqlCommand("SELECT min(ID) FROM a_Ciselnik with (nolock) WHERE CiselnikID=@ID AND Val_" & CInt(Sloupec) & " LIKE @Vzor", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDCiselnik)
-            cm.Parameters.AddWithValue("@Vzor", Vzor)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT min(ID) FROM a_Ciselnik with (nolock) WHERE CiselnikID=@ID AND Val_" & CInt(Sloupec) & " LIKE @Vzor", "@ID", IDCiselnik, "@Vzor", Vzor)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
     End Function
 
     ''' <summary>Ciselniky, jak je plni editor pohledavky mimo system (052): meny.</summary>

@@ -11,13 +11,7 @@ Public Class Print
     ''' Den bez událostí má jen datum a typ dne.
     ''' </summary>
     Public Shared Sub GenerujDenniDataproTisk(ByVal IDUzivatel As Integer, ByVal Den As Date, ByVal GUID As String)
-        Dim Udalosti As New DataTable
-        Dim da As New SqlDataAdapter("SELECT Datum, DatumProtiAkce FROM PERSONALISTIKA_VykazPrace_Detaily WHERE ID_Uzivatel=@ID_Uzivatel AND Datum>=@Od AND Datum<@Do", Database.Connection)
-        da.SelectCommand.Parameters.AddWithValue("@ID_Uzivatel", IDUzivatel)
-        da.SelectCommand.Parameters.AddWithValue("@Od", Den.Date)
-        da.SelectCommand.Parameters.AddWithValue("@Do", Den.Date.AddDays(1))
-        da.Fill(Udalosti)
-        Database.Close(da)
+        Dim Udalosti As DataTable = Database.Tabulka("SELECT Datum, DatumProtiAkce FROM PERSONALISTIKA_VykazPrace_Detaily WHERE ID_Uzivatel=@ID_Uzivatel AND Datum>=@Od AND Datum<@Do", "@ID_Uzivatel", IDUzivatel, "@Od", Den.Date, "@Do", Den.Date.AddDays(1))
 
         Dim Prichod As Object = DBNull.Value, Odchod As Object = DBNull.Value
         Dim Minuty As Double = 0
@@ -41,19 +35,7 @@ Public Class Print
             TypDne = "Pracovní den"
         End If
 
-        Dim cmd As New SqlCommand("INSERT INTO PERSONALISTIKA_VykazPrace_Detaily_Print (Guid, ID_Uzivatel, Datum, TypDne, Prichod, Odchod, Odpracovano) VALUES (@Guid, @ID_Uzivatel, @Datum, @TypDne, @Prichod, @Odchod, @Odpracovano)", Database.Connection)
-        Try
-            cmd.Parameters.AddWithValue("@Guid", GUID)
-            cmd.Parameters.AddWithValue("@ID_Uzivatel", IDUzivatel)
-            cmd.Parameters.AddWithValue("@Datum", Den.Date)
-            cmd.Parameters.AddWithValue("@TypDne", TypDne)
-            cmd.Parameters.AddWithValue("@Prichod", Prichod)
-            cmd.Parameters.AddWithValue("@Odchod", Odchod)
-            cmd.Parameters.AddWithValue("@Odpracovano", Math.Round(Minuty / 60, 2))
-            cmd.ExecuteNonQuery()
-        Finally
-            Database.Close(cmd)
-        End Try
+        Database.Execute("INSERT INTO PERSONALISTIKA_VykazPrace_Detaily_Print (Guid, ID_Uzivatel, Datum, TypDne, Prichod, Odchod, Odpracovano) VALUES (@Guid, @ID_Uzivatel, @Datum, @TypDne, @Prichod, @Odchod, @Odpracovano)", "@Guid", GUID, "@ID_Uzivatel", IDUzivatel, "@Datum", Den.Date, "@TypDne", TypDne, "@Prichod", Prichod, "@Odchod", Odchod, "@Odpracovano", Math.Round(Minuty / 60, 2))
     End Sub
 
 End Class

@@ -9,15 +9,9 @@ Public Class Settings
         ''' SET_ID 100019000 + tiskopis); -1, kdyz neni nastaven.
         ''' </summary>
         Public Shared Function IDBaseReport(ByVal Tiskopis As Doklady.Vydane.Enums.VychoziTiskopisy) As Integer
-            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@ID", 100019000 + CInt(Tiskopis))
-                Dim v As String = Cmd.ExecuteScalar & ""
-                If v = "" Then Return -1
-                Return CInt(Val(v))
-            Finally
-                Database.Close(Cmd)
-            End Try
+            Dim v As String = Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 100019000 + CInt(Tiskopis)) & ""
+            If v = "" Then Return -1
+            Return CInt(Val(v))
         End Function
     End Class
 End Class

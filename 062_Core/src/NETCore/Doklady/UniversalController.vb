@@ -105,13 +105,7 @@ Public Class UniversalController
 
     ''' <summary>Druh dokladu (DOKLADY.ID_DruhDokladu).</summary>
     Public Shared Function Druh(ByVal ID As Integer) As Vydane.Enums.Druhy
-        Dim Cmd As New SqlCommand("SELECT isnull(ID_DruhDokladu, -1) FROM DOKLADY WHERE ID=@ID", Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@ID", ID)
-            Return CType(CInt(Val(Cmd.ExecuteScalar & "")), Vydane.Enums.Druhy)
-        Finally
-            Database.Close(Cmd)
-        End Try
+        Return CType(CInt(Val(Database.Scalar("SELECT isnull(ID_DruhDokladu, -1) FROM DOKLADY WHERE ID=@ID", "@ID", ID) & "")), Vydane.Enums.Druhy)
     End Function
 
     ''' <summary>
@@ -183,24 +177,11 @@ Public Class UniversalController
     End Sub
 
     Private Shared Function Sloupec(ByVal Nazev As String, ByVal ID As Integer) As String
-        Dim cm As New SqlCommand("SELECT " & Nazev & " FROM DOKLADY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar & ""
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Nazev & " FROM DOKLADY WHERE ID=@ID", "@ID", ID) & ""
     End Function
 
     Private Shared Sub NastavSloupec(ByVal Nazev As String, ByVal ID As Integer, ByVal Hodnota As String)
-        Dim cm As New SqlCommand("UPDATE DOKLADY SET " & Nazev & "=@Hodnota WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Hodnota", Hodnota & "")
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY SET " & Nazev & "=@Hodnota WHERE ID=@ID", "@Hodnota", Hodnota & "", "@ID", ID)
     End Sub
 
     ''' <summary>Obsah dokladu (DOKLADY.Obsah); s Prepocitat se cte z nazvu jeho polozek.</summary>
@@ -230,13 +211,7 @@ Public Class UniversalController
     Public Shared Property StavObsahu(ByVal ID As Integer, ByVal Prepocitat As Boolean) As String
         Get
             If Not Prepocitat Then Return Sloupec("StavObsahu", ID)
-            Dim cm As New SqlCommand("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Return If(CInt(cm.ExecuteScalar) = 0, "naskladněno", "nenaskladněno")
-            Finally
-                Database.Close(cm)
-            End Try
+            Return If(CInt(Database.Scalar("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", "@ID", ID)) = 0, "naskladněno", "nenaskladněno")
         End Get
         Set(ByVal value As String)
             NastavSloupec("StavObsahu", ID, value)
@@ -245,23 +220,10 @@ Public Class UniversalController
     ''' <summary>Doklad je pohledavka nebo zavazek vedeny mimo system (DOKLADY.Je_MimoIS, zapisuje i Prijate.Doklad.Create); 052 PCLDoklady ho otevira v Doklad_PohledavkaMimoIS.</summary>
     Public Shared Property JePohledavkaZavazekMimoIS(ByVal ID As Integer) As Boolean
         Get
-            Dim Cmd As New SqlCommand("SELECT isnull(Je_MimoIS,0) FROM DOKLADY WHERE ID=@ID", Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@ID", ID)
-                Return Val(Cmd.ExecuteScalar & "") <> 0
-            Finally
-                Database.Close(Cmd)
-            End Try
+            Return Val(Database.Scalar("SELECT isnull(Je_MimoIS,0) FROM DOKLADY WHERE ID=@ID", "@ID", ID) & "") <> 0
         End Get
         Set(ByVal value As Boolean)
-            Dim Cmd As New SqlCommand("UPDATE DOKLADY SET Je_MimoIS=@V WHERE ID=@ID", Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@V", If(value, 1, 0))
-                Cmd.Parameters.AddWithValue("@ID", ID)
-                Cmd.ExecuteNonQuery()
-            Finally
-                Database.Close(Cmd)
-            End Try
+            Database.Execute("UPDATE DOKLADY SET Je_MimoIS=@V WHERE ID=@ID", "@V", If(value, 1, 0), "@ID", ID)
         End Set
     End Property
 

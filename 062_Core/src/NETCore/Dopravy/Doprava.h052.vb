@@ -9,13 +9,7 @@ Namespace NETCore.Dopravy
 Partial Public Class Doprava
 
     Private Shared Function Udaj(ByVal Tabulka As String, ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM " & Tabulka & " WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM " & Tabulka & " WHERE ID=@ID", "@ID", ID)
     End Function
 
     Friend Shared Function Cislo(ByVal Sloupec As String, ByVal IDDoprava As Integer, ByVal Vychozi As Integer) As Integer

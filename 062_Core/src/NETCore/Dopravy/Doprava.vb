@@ -9,36 +9,17 @@ Public Class Doprava
     ''' </summary>
     Public Shared Property DeliveryWeightLimit(ByVal ID As Integer) As Double
         Get
-            Dim cm As New SqlCommand("SELECT LimitVahy FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Return Database.cSysnum(cm.ExecuteScalar & "")
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Database.cSysnum(Database.Scalar("SELECT LimitVahy FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@ID", "@ID", ID) & "")
         End Get
         Set(ByVal value As Double)
-            Dim cm As New SqlCommand("UPDATE DOPRAVA_CIS_SkupinyDoprav SET LimitVahy=@LimitVahy WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@LimitVahy", value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE DOPRAVA_CIS_SkupinyDoprav SET LimitVahy=@LimitVahy WHERE ID=@ID", "@LimitVahy", value, "@ID", ID)
         End Set
     End Property
 
     ''' <summary>Nazev trasy (NazevDopravy); neexistujici trasa da "".</summary>
     Public Shared ReadOnly Property Nazev(ByVal ID As Integer) As String
         Get
-            Dim cm As New SqlCommand("SELECT NazevDopravy FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Return Trim(cm.ExecuteScalar & "")
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Trim(Database.Scalar("SELECT NazevDopravy FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@ID", "@ID", ID) & "")
         End Get
     End Property
     ''' <summary>
@@ -69,13 +50,7 @@ Public Class Doprava
     ''' carovy kod (DotazNa_CarovyKod = 1); neexistujici doprava da False.
     ''' </summary>
     Public Shared Function DotazNa_CarovyKod(ByVal IDDoprava As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT DotazNa_CarovyKod FROM DOPRAVA_CIS_SeznamDoprav WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDDoprava)
-            Return Val(cm.ExecuteScalar & "") = 1
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT DotazNa_CarovyKod FROM DOPRAVA_CIS_SeznamDoprav WHERE ID=@ID", "@ID", IDDoprava) & "") = 1
     End Function
 
     ''' <summary>
@@ -83,15 +58,8 @@ Public Class Doprava
     ''' te formy uhrady, jinak doprava sluzby bez formy uhrady; -1 zadna.
     ''' </summary>
     Public Shared Function DopravakDopravniSluzbe(ByVal IDSkupina As Integer, ByVal IDFormaUhrady As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM DOPRAVA_CIS_SeznamDoprav WHERE SkupinaID=@S AND (ID_FormaUhrady=@F OR ID_FormaUhrady IS NULL) ORDER BY CASE WHEN ID_FormaUhrady=@F THEN 0 ELSE 1 END, ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@S", IDSkupina)
-            cm.Parameters.AddWithValue("@F", IDFormaUhrady)
-            Dim v As Object = cm.ExecuteScalar
-            Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT TOP 1 ID FROM DOPRAVA_CIS_SeznamDoprav WHERE SkupinaID=@S AND (ID_FormaUhrady=@F OR ID_FormaUhrady IS NULL) ORDER BY CASE WHEN ID_FormaUhrady=@F THEN 0 ELSE 1 END, ID", "@S", IDSkupina, "@F", IDFormaUhrady)
+        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
     End Function
 
 End Class

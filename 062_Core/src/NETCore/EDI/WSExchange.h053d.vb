@@ -60,15 +60,7 @@ Partial Public Class WSExchange
     End Function
 
     Private Shared Function ProduktSkupiny(ByVal IDSkupina As Integer, ByVal IDDodavatel As Integer, ByVal SklademNejdrive As Boolean, ByVal IDSklad As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT TOP 1 P.ID FROM SKLAD_Produkty P LEFT JOIN SKLAD_Karty K ON K.ID_Produkt=P.ID AND K.ID_Sklad=@S WHERE P.ID_Parent=@G AND P.ID_Level=2 AND (@D=-1 OR P.ID_Dodavatel=@D) ORDER BY " & If(SklademNejdrive, "CASE WHEN isnull(K.MJ_FIFO,0)>0 THEN 0 ELSE 1 END, ", "") & "P.ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@G", IDSkupina)
-            cm.Parameters.AddWithValue("@D", IDDodavatel)
-            cm.Parameters.AddWithValue("@S", IDSklad)
-            Return CInt(Val(cm.ExecuteScalar() & ""))
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Val(Database.Scalar("SELECT TOP 1 P.ID FROM SKLAD_Produkty P LEFT JOIN SKLAD_Karty K ON K.ID_Produkt=P.ID AND K.ID_Sklad=@S WHERE P.ID_Parent=@G AND P.ID_Level=2 AND (@D=-1 OR P.ID_Dodavatel=@D) ORDER BY " & If(SklademNejdrive, "CASE WHEN isnull(K.MJ_FIFO,0)>0 THEN 0 ELSE 1 END, ", "") & "P.ID", "@G", IDSkupina, "@D", IDDodavatel, "@S", IDSklad) & ""))
     End Function
 
     ''' <summary>Prehled objednavky odberatele ID s jejimi polozkami (kod, znacka, nazev, mnozstvi objednane, dodane, zrusene, cena).</summary>

@@ -46,26 +46,12 @@ Public Class Employee
 
     ''' <summary>Archivuje kartu zamestnance: zapise, kdo, kdy a proc.</summary>
     Public Shared Sub Archivovat(ByVal ID As Integer, ByVal Duvod As String)
-        Dim cm As New SqlCommand("UPDATE UZIVATELE SET Je_Zamestnanec_Aktivni=0, Zam_ArchivovalID=@Kdo, Zam_DatumArchivace=getdate(), Zam_DuvodArchivace=@Duvod WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Kdo", CurrentConnection.mdCurrent.User.ID)
-            cm.Parameters.AddWithValue("@Duvod", Duvod & "")
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE UZIVATELE SET Je_Zamestnanec_Aktivni=0, Zam_ArchivovalID=@Kdo, Zam_DatumArchivace=getdate(), Zam_DuvodArchivace=@Duvod WHERE ID=@ID", "@Kdo", CurrentConnection.mdCurrent.User.ID, "@Duvod", Duvod & "", "@ID", ID)
     End Sub
 
     ''' <summary>Vrati archivovanou kartu zamestnance mezi aktivni.</summary>
     Public Shared Sub Aktivovat(ByVal ID As Integer)
-        Dim cm As New SqlCommand("UPDATE UZIVATELE SET Je_Zamestnanec_Aktivni=1, Zam_ArchivovalID=NULL, Zam_DatumArchivace=NULL, Zam_DuvodArchivace=NULL WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE UZIVATELE SET Je_Zamestnanec_Aktivni=1, Zam_ArchivovalID=NULL, Zam_DatumArchivace=NULL, Zam_DuvodArchivace=NULL WHERE ID=@ID", "@ID", ID)
     End Sub
 
     ''' <summary>Aktivni pracovni pomer zamestnance (UZIVATELE.PracovniPomer_ID); -1, kdyz zadny neni.</summary>
@@ -74,15 +60,9 @@ Public Class Employee
     End Function
 
     Private Shared Function Hodnota(ByVal Sql As String, ByVal ID As Integer, ByVal Nenalezeno As Integer) As Object
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return Nenalezeno
-            Return v
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar(Sql, "@ID", ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return Nenalezeno
+        Return v
     End Function
 
 End Class

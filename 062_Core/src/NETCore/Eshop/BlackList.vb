@@ -15,13 +15,7 @@ Public Class BlackList
     End Sub
 
     Private Shared Sub Provest(ByVal Sql As String, ByVal IP As String)
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@IP", IP & "")
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute(Sql, "@IP", IP & "")
     End Sub
 
 End Class

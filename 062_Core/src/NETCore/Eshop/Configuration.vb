@@ -3,26 +3,13 @@ Namespace NETCore.Eshop.Configuration
     Public Class Customer
 
         Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
-            Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Dim v As Object = cm.ExecuteScalar()
-                If IsDBNull(v) Then Return Nothing
-                Return v
-            Finally
-                Database.Close(cm)
-            End Try
+            Dim v As Object = Database.Scalar("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID)
+            If IsDBNull(v) Then Return Nothing
+            Return v
         End Function
 
         Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
-            Dim cm As New SqlCommand("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Value", Value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
         End Sub
 
         Public Shared Property Eshop_EnableChildRegistration(ByVal ID As Integer) As Boolean
@@ -175,26 +162,13 @@ Namespace NETCore.Eshop.Configuration
     Public Class CustomerAdvancedServices
 
         Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
-            Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Dim v As Object = cm.ExecuteScalar()
-                If IsDBNull(v) Then Return Nothing
-                Return v
-            Finally
-                Database.Close(cm)
-            End Try
+            Dim v As Object = Database.Scalar("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID)
+            If IsDBNull(v) Then Return Nothing
+            Return v
         End Function
 
         Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
-            Dim cm As New SqlCommand("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Value", Value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
         End Sub
 
         Public Shared Property TecRMI(ByVal ID As Integer) As Integer

@@ -35,13 +35,7 @@ Public Class Reporting
     End Sub
 
     Private Shared Sub Prikaz(ByVal SQL As String, ByVal ID As Integer)
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute(SQL, "@ID", ID)
     End Sub
 End Class
 End Namespace

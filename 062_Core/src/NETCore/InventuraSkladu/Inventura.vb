@@ -52,13 +52,7 @@ Public Class Inventura
     End Function
 
     Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM INVENTURA WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM INVENTURA WHERE ID=@ID", "@ID", ID)
     End Function
 End Class
 End Namespace

@@ -72,25 +72,12 @@ Public Class UI
     Private Const SETID_UsedUniqueCount As Integer = 1990500002
 
     Private Shared Function ReadCount(ByVal SetID As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING with (nolock) WHERE SET_ID=@SET_ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@SET_ID", SetID)
-            Return CInt(Val(cm.ExecuteScalar & ""))
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Val(Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING with (nolock) WHERE SET_ID=@SET_ID", "@SET_ID", SetID) & ""))
     End Function
 
     Private Shared Sub WriteCount(ByVal SetID As Integer, ByVal Value As Integer)
         Core.[Shared].Service.VerifySetID(SetID, "0")
-        Dim cm As New SqlCommand("UPDATE Z_SYSTEM_GLOBAL_SETTING SET SET_VALUE=@SET_VALUE WHERE SET_ID=@SET_ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@SET_VALUE", CStr(Value))
-            cm.Parameters.AddWithValue("@SET_ID", SetID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE Z_SYSTEM_GLOBAL_SETTING SET SET_VALUE=@SET_VALUE WHERE SET_ID=@SET_ID", "@SET_VALUE", CStr(Value), "@SET_ID", SetID)
     End Sub
 
     ''' <summary>

@@ -13,13 +13,7 @@ Public Class CountryOptions
 
     Public ReadOnly Property DocumentsCountryModel As Config.[Global].Enums.CountryModel
         Get
-            Dim Cmd As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@ID", 100045013)
-                Return CType(CInt(Val(Cmd.ExecuteScalar & "")), Config.[Global].Enums.CountryModel)
-            Finally
-                Database.Close(Cmd)
-            End Try
+            Return CType(CInt(Val(Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 100045013) & "")), Config.[Global].Enums.CountryModel)
         End Get
     End Property
 End Class

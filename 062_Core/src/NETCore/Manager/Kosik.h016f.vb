@@ -29,24 +29,11 @@ Partial Public Class Kosik
     End Property
 
     Private Shared Function Cist(ByVal Sloupec As String, ByVal ID As Integer) As String
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SKLAD_Kosik WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar & ""
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM SKLAD_Kosik WHERE ID=@ID", "@ID", ID) & ""
     End Function
 
     Private Shared Sub Zapsat(ByVal SQL As String, ByVal ID As Integer, ByVal Hodnota As Integer)
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@H", Hodnota)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute(SQL, "@H", Hodnota, "@ID", ID)
     End Sub
 End Class
 End Namespace

@@ -4,13 +4,7 @@ Namespace NETCore.Manager
 Public Class Kosik
 
     Private Shared Sub Prikaz(ByVal SQL As String, ByVal ID As Integer)
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute(SQL, "@ID", ID)
     End Sub
 
     ''' <summary>Presune odlozenou polozku ID do dnesniho kosiku zakaznika (dnesni datum, bezna polozka).</summary>

@@ -54,15 +54,7 @@ Public Class AutoFinisher
             "WHERE  Objednavky.ID_Typ = 1 AND Objednavky.ID_Stredisko = @IDStredisko AND " &
             "       isnull(Polozky.Mnozstvi,0.0) - isnull(Polozky.Mnozstvi_Dodano,0.0) - isnull(Polozky.Mnozstvi_Zruseno,0.0) > 0 " &
             "ORDER BY Objednavky.Datum, Objednavky.ID, Polozky.ID "
-        Dim dt As New DataTable
-        Dim da As New SqlDataAdapter(SQL, Database.Connection)
-        Try
-            da.SelectCommand.Parameters.AddWithValue("@IDSklad", IDSklad)
-            da.SelectCommand.Parameters.AddWithValue("@IDStredisko", IDStredisko)
-            da.Fill(dt)
-        Finally
-            Database.Close(da)
-        End Try
+        Dim dt As DataTable = Database.Tabulka(SQL, "@IDSklad", IDSklad, "@IDStredisko", IDStredisko)
 
         ' Volna zasoba produktu = skladem minus vse, co je na tomto skladu uz uvolneno pro
         ' otevrene polozky; rozdeluje se polozkam v poradi objednavek.

@@ -8,13 +8,7 @@ Public Class AutoRelease
 
     ''' <summary>Zrusi nepotvrzena uvolneni polozky IDPolozka.</summary>
     Public Shared Sub ClearRelease(ByVal IDPolozka As Integer)
-        Dim cm As New SqlCommand("DELETE FROM OBJEDNAVKY_Polozky_Release WHERE IDPolozka=@ID AND DateCommited IS NULL", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDPolozka)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM OBJEDNAVKY_Polozky_Release WHERE IDPolozka=@ID AND DateCommited IS NULL", "@ID", IDPolozka)
     End Sub
 
     ''' <summary>
@@ -31,16 +25,7 @@ Public Class AutoRelease
                 If F.ReleaseSuspended AndAlso Not I.EnforceSuspendedRelease Then Continue For
                 Dim Mnozstvi As Double = Math.Min(I.QtyAvailable, I.QtyRemain) - I.QtyReleased
                 If Mnozstvi <= 0 Then Continue For
-                Dim cm As New SqlCommand("INSERT INTO OBJEDNAVKY_Polozky_Release (IDPolozka, IDSklad, Mnozstvi, ORIGQTY, IDObjednavka) VALUES (@ID, @Sklad, @M, @M, @Obj)", Database.Connection)
-                Try
-                    cm.Parameters.AddWithValue("@ID", I.ID)
-                    cm.Parameters.AddWithValue("@Sklad", IDSklad)
-                    cm.Parameters.AddWithValue("@M", Mnozstvi)
-                    cm.Parameters.AddWithValue("@Obj", I.IDOrder)
-                    cm.ExecuteNonQuery()
-                Finally
-                    Database.Close(cm)
-                End Try
+                Database.Execute("INSERT INTO OBJEDNAVKY_Polozky_Release (IDPolozka, IDSklad, Mnozstvi, ORIGQTY, IDObjednavka) VALUES (@ID, @Sklad, @M, @M, @Obj)", "@ID", I.ID, "@Sklad", IDSklad, "@M", Mnozstvi, "@Obj", I.IDOrder)
                 Pocet += 1
             Next
         Next

@@ -7,15 +7,8 @@ Public Class Import
 
     ''' <summary>Druh kontaktu (a_Ciselnik) podle kodu ve Val_2 ciselniku druhu kontaktu; -1, kdyz neni.</summary>
     Private Shared Function TypKontaktu(ByVal Kod As String) As Integer
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM a_Ciselnik WHERE CiselnikID=@Ciselnik AND Val_2=@Kod", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Ciselnik", CiselnikDruhuKontaktu)
-            cm.Parameters.AddWithValue("@Kod", Kod)
-            Dim v As Object = cm.ExecuteScalar
-            Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT TOP 1 ID FROM a_Ciselnik WHERE CiselnikID=@Ciselnik AND Val_2=@Kod", "@Ciselnik", CiselnikDruhuKontaktu, "@Kod", Kod)
+        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
     End Function
 
     ''' <summary>Ciselnik druhu kontaktu (telefon, e-mail ...).</summary>

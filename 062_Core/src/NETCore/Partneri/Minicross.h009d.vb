@@ -45,13 +45,7 @@ Namespace NETCore.Produkty
 Partial Public Class Skupina
     ''' <summary>Skupina (karta SKLAD_Produkty) s carovym kodem BarCode; -1, neni-li.</summary>
     Public Shared Function GetIDForBarCode(ByVal BarCode As String) As Integer
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE CarovyKod=@Kod ORDER BY ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Kod", BarCode & "")
-            Return CInt(Val(cm.ExecuteScalar & "-1"))
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Val(Database.Scalar("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE CarovyKod=@Kod ORDER BY ID", "@Kod", BarCode & "") & "-1"))
     End Function
 End Class
 End Namespace

@@ -6,15 +6,9 @@ Public Class Osoby
 
     ''' <summary>Partner (ID_Kontakt), ke kteremu osoba ID patri; -1, kdyz osoba neni.</summary>
     Public Shared Function IDPartnera(ByVal ID As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT ID_Kontakt FROM SYSTEM_Kontakty_Osoby WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT ID_Kontakt FROM SYSTEM_Kontakty_Osoby WHERE ID=@ID", "@ID", ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
     End Function
 
 End Class

@@ -23,18 +23,7 @@ Partial Public Class Partner
 
     ''' <summary>Pocet dokladu typu Typ a druhu Druh partnera IDPartner pro prijemce IDPrijemce s datem od Od do Do.</summary>
     Public Shared Function PocetDokladu(ByVal IDPartner As Integer, ByVal IDPrijemce As Integer, ByVal Typ As Integer, ByVal Druh As Integer, ByVal Od As Date, ByVal [Do] As Date) As Integer
-        Dim cm As New SqlCommand("SELECT count(*) FROM DOKLADY WHERE ID_Kontakt=@ID AND isnull(ID_Prijemce,ID_Kontakt)=@Prijemce AND ID_TypDokladu=@Typ AND ID_DruhDokladu=@Druh AND Datum BETWEEN @Od AND @Do", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDPartner)
-            cm.Parameters.AddWithValue("@Prijemce", IDPrijemce)
-            cm.Parameters.AddWithValue("@Typ", Typ)
-            cm.Parameters.AddWithValue("@Druh", Druh)
-            cm.Parameters.AddWithValue("@Od", Od)
-            cm.Parameters.AddWithValue("@Do", [Do])
-            Return CInt(cm.ExecuteScalar())
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT count(*) FROM DOKLADY WHERE ID_Kontakt=@ID AND isnull(ID_Prijemce,ID_Kontakt)=@Prijemce AND ID_TypDokladu=@Typ AND ID_DruhDokladu=@Druh AND Datum BETWEEN @Od AND @Do", "@ID", IDPartner, "@Prijemce", IDPrijemce, "@Typ", Typ, "@Druh", Druh, "@Od", Od, "@Do", [Do]))
     End Function
 
     ''' <summary>Nevydane mnozstvi uvolneni zakaznika zustava jako nedodavka (SYSTEM_Kontakty.StoreBackOrder = 1).</summary>

@@ -90,13 +90,7 @@ Public Class Partner
     ''' </summary>
     Public Shared ReadOnly Property ZkratkaDodavatele(ByVal ID As Integer) As String
         Get
-            Dim cm As New SqlCommand("SELECT JeDodavatel_Zkratka FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Return Trim(cm.ExecuteScalar & "")
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Trim(Database.Scalar("SELECT JeDodavatel_Zkratka FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID) & "")
         End Get
     End Property
 
@@ -179,27 +173,14 @@ Public Class Partner
 #Region "Nastaveni partnera (sloupce SYSTEM_Kontakty)"
     ''' <summary>Hodnota sloupce Sloupec partnera ID (Nothing, kdyz partner neni nebo hodnota chybi).</summary>
     Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Object = cm.ExecuteScalar()
-            If IsDBNull(v) Then Return Nothing
-            Return v
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID)
+        If IsDBNull(v) Then Return Nothing
+        Return v
     End Function
 
     ''' <summary>Zapise hodnotu do sloupce Sloupec partnera ID.</summary>
     Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
-        Dim cm As New SqlCommand("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Value", If(Value, DBNull.Value))
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
     End Sub
 
     Public Shared Property AutoFinisherAggregateSplitByDeliveryAddress(ByVal ID As Integer) As Boolean
@@ -783,24 +764,12 @@ Public Class Partner
 
     ''' <summary>True, kdyz ma partner platne (nesmazane) vystrahy (SYSTEM_Kontakty_Vystrahy).</summary>
     Public Shared Function get_MaVystrahy(ByVal ID As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT count(*) FROM SYSTEM_Kontakty_Vystrahy WHERE ID_Kontakt=@ID AND isnull(Deleted,0)=0", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return CInt(cm.ExecuteScalar) > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT count(*) FROM SYSTEM_Kontakty_Vystrahy WHERE ID_Kontakt=@ID AND isnull(Deleted,0)=0", "@ID", ID)) > 0
     End Function
 
     ''' <summary>True, kdyz ma sidlo provozovny (SYSTEM_Kontakty s ID_Centraly sidla a Je_Provozovna=1).</summary>
     Public Shared Function MaProvozovny(ByVal ID As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT count(*) FROM SYSTEM_Kontakty WHERE ID_Centraly=@ID AND isnull(Je_Provozovna,0)=1", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return CInt(cm.ExecuteScalar) > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT count(*) FROM SYSTEM_Kontakty WHERE ID_Centraly=@ID AND isnull(Je_Provozovna,0)=1", "@ID", ID)) > 0
     End Function
 
     ''' <summary>Materska karta subdealera (ID_Materska); -1, kdyz neni.</summary>
@@ -848,28 +817,13 @@ Public Class Partner
 
     ''' <summary>Prida partnerovi kontakt (telefon, e-mail ...) typu IDTyp do SYSTEM_Kontakty_SeznamKontaktu.</summary>
     Public Shared Sub AddKontakt(ByVal ID As Integer, ByVal Kontakt As String, ByVal IDTyp As Integer)
-        Dim cm As New SqlCommand("INSERT INTO SYSTEM_Kontakty_SeznamKontaktu (KontaktID, TypKontaktuID, ObsahKontaktu) VALUES (@ID, @Typ, @Kontakt)", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@Typ", IDTyp)
-            cm.Parameters.AddWithValue("@Kontakt", Kontakt)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("INSERT INTO SYSTEM_Kontakty_SeznamKontaktu (KontaktID, TypKontaktuID, ObsahKontaktu) VALUES (@ID, @Typ, @Kontakt)", "@ID", ID, "@Typ", IDTyp, "@Kontakt", Kontakt)
     End Sub
 
     ''' <summary>Zkopiruje cenove nastaveni (hladina, oblast, rezim, meny) partnera IDZdroj na partnery v seznamu.</summary>
     Public Shared Sub CopyPriceSetting(ByVal IDZdroj As Integer, ByVal Partneri As Collection)
         For Each IDCil As Object In Partneri
-            Dim cm As New SqlCommand("UPDATE C SET CenovaSkupina=Z.CenovaSkupina, ID_Area=Z.ID_Area, Price_CustomerMode=Z.Price_CustomerMode, ID_Mena=Z.ID_Mena, ID_MenaCenik=Z.ID_MenaCenik FROM SYSTEM_Kontakty C, SYSTEM_Kontakty Z WHERE C.ID=@Cil AND Z.ID=@Zdroj", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Cil", CInt(IDCil))
-                cm.Parameters.AddWithValue("@Zdroj", IDZdroj)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE C SET CenovaSkupina=Z.CenovaSkupina, ID_Area=Z.ID_Area, Price_CustomerMode=Z.Price_CustomerMode, ID_Mena=Z.ID_Mena, ID_MenaCenik=Z.ID_MenaCenik FROM SYSTEM_Kontakty C, SYSTEM_Kontakty Z WHERE C.ID=@Cil AND Z.ID=@Zdroj", "@Cil", CInt(IDCil), "@Zdroj", IDZdroj)
         Next
     End Sub
 
@@ -979,13 +933,7 @@ Public Class Partner
 
 
     Private Shared Function Sloupec(ByVal ID As Integer, ByVal Sql As String) As Object
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar(Sql, "@ID", ID)
     End Function
 
     ''' <summary>Jmeno skupiny ve sloupci DefaultReport_*: prvni jmeno jeji hodnoty v poradi deklarace.</summary>
@@ -994,13 +942,7 @@ Public Class Partner
     End Function
     ''' <summary>Dodavateli se na skladovy stitek tiskne cizi kod polozky (SYSTEM_Kontakty.TisknoutCiziKodNaSkladovyStitek = 1).</summary>
     Public Shared Function TisknoutCiziKodNaSkladovyStitek(ByVal ID As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT TisknoutCiziKodNaSkladovyStitek FROM SYSTEM_Kontakty WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return Val(cm.ExecuteScalar & "") = 1
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT TisknoutCiziKodNaSkladovyStitek FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID) & "") = 1
     End Function
 End Class
 End Namespace

@@ -3,13 +3,7 @@ Partial Public Class UI
     ''' <summary>Partner (SYSTEM_Kontakty) s ICO; prvni podle ID, -1 zadny nebo prazdne ICO.</summary>
     Public Shared Function FindByICO(ByVal ICO As String) As Integer
         If Trim(ICO & "").Length = 0 Then Return -1
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SYSTEM_Kontakty WHERE replace(ICO,' ','')=@ICO ORDER BY ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ICO", Replace(Trim(ICO), " ", ""))
-            Return CInt(Val(If(cm.ExecuteScalar, -1) & ""))
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Val(If(Database.Scalar("SELECT TOP 1 ID FROM SYSTEM_Kontakty WHERE replace(ICO,' ','')=@ICO ORDER BY ID", "@ICO", Replace(Trim(ICO), " ", "")), -1) & ""))
     End Function
 End Class
 End Namespace

@@ -6,13 +6,7 @@ Public Class Vozidla
 
     ''' <summary>Odstrani vozidlo ID.</summary>
     Public Shared Sub Delete(ByVal ID As Integer)
-        Dim cm As New SqlCommand("DELETE FROM SHOP_EnhancedInfo_SPZ WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM SHOP_EnhancedInfo_SPZ WHERE ID=@ID", "@ID", ID)
     End Sub
 
 End Class

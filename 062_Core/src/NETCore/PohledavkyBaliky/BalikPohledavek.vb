@@ -17,13 +17,7 @@ Public Class BalikPohledavek
     End Function
 
     Private Shared Function Prikaz(ByVal Sql As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar(Sql, "@ID", ID)
     End Function
 
     ''' <summary>Odstrani balik ID s jeho resenimi; jeho doklady z baliku uvolni. False pri chybe.</summary>
@@ -40,14 +34,7 @@ Public Class BalikPohledavek
     ''' <summary>Zaradi doklady do baliku ID.</summary>
     Public Shared Sub AddItems(ByVal ID As Integer, ByVal Doklady As List(Of Integer))
         For Each IDDoklad As Integer In Doklady
-            Dim cm As New SqlCommand("UPDATE DOKLADY SET ID_Pohledavka=@ID WHERE ID=@Doklad", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.Parameters.AddWithValue("@Doklad", IDDoklad)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE DOKLADY SET ID_Pohledavka=@ID WHERE ID=@Doklad", "@ID", ID, "@Doklad", IDDoklad)
         Next
     End Sub
 
@@ -127,15 +114,7 @@ Public Class BalikPohledavek
             For Each k As DataRow In Kroky.Rows
                 Dim Od As Date = If(Val(k("TypCekani") & "") = 1, Dnes, Termin)
                 Termin = Od.AddDays(Val(k("DobaCekani") & ""))
-                Dim ck As New SqlCommand("INSERT INTO DOKLADY_Pohledavky_Reseni (ID_Pohledavka, ID_Reseni, ID_Uzivatel, Je_Splneno, Datum, Datum_Zavedeni) VALUES (@ID, @Reseni, -1, 0, @Datum, getdate())", Database.Connection)
-                Try
-                    ck.Parameters.AddWithValue("@ID", ID)
-                    ck.Parameters.AddWithValue("@Reseni", CInt(Val(k("ID_Reseni") & "")))
-                    ck.Parameters.AddWithValue("@Datum", Termin)
-                    ck.ExecuteNonQuery()
-                Finally
-                    Database.Close(ck)
-                End Try
+                Database.Execute("INSERT INTO DOKLADY_Pohledavky_Reseni (ID_Pohledavka, ID_Reseni, ID_Uzivatel, Je_Splneno, Datum, Datum_Zavedeni) VALUES (@ID, @Reseni, -1, 0, @Datum, getdate())", "@ID", ID, "@Reseni", CInt(Val(k("ID_Reseni") & "")), "@Datum", Termin)
             Next
             UpdateValue(ID)
             UpdateValuePayed(ID)

@@ -20,13 +20,7 @@ Public MustInherit Class PokladniDoklad
     End Property
 
     Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Dim Cmd As New SqlCommand("SELECT " & Sloupec & " FROM DOKLADY_PrijmoveDoklady WITH (NOLOCK) WHERE ID=@ID", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@ID", ID)
-            Return Cmd.ExecuteScalar
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return NETCore.Database.Scalar("SELECT " & Sloupec & " FROM DOKLADY_PrijmoveDoklady WITH (NOLOCK) WHERE ID=@ID", "@ID", ID)
     End Function
 
     ''' <summary>
@@ -56,14 +50,7 @@ Public MustInherit Class PokladniDoklad
             Return CInt(Val(Hodnota("ID_Uzivatel", ID) & ""))
         End Get
         Set(ByVal value As Integer)
-            Dim Cmd As New SqlCommand("UPDATE DOKLADY_PrijmoveDoklady SET ID_Uzivatel=@IDUzivatel WHERE ID=@ID", NETCore.Database.Connection)
-            Try
-                Cmd.Parameters.AddWithValue("@IDUzivatel", value)
-                Cmd.Parameters.AddWithValue("@ID", ID)
-                Cmd.ExecuteNonQuery()
-            Finally
-                NETCore.Database.Close(Cmd)
-            End Try
+            NETCore.Database.Execute("UPDATE DOKLADY_PrijmoveDoklady SET ID_Uzivatel=@IDUzivatel WHERE ID=@ID", "@IDUzivatel", value, "@ID", ID)
         End Set
     End Property
 

@@ -17,17 +17,9 @@ Public Class Cross
     End Property
 
     Private Shared Function Scalar(ByVal Sql As String, ByVal ParamArray Values() As Object) As Object
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            For i As Integer = 0 To Values.Length - 1
-                cm.Parameters.AddWithValue("@p" & i, Values(i))
-            Next
-            Dim o As Object = cm.ExecuteScalar
-            If IsDBNull(o) Then Return Nothing
-            Return o
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim o As Object = Database.Scalar(Sql, Database.Poradi("@p", Values))
+        If IsDBNull(o) Then Return Nothing
+        Return o
     End Function
 
     ''' <summary>
@@ -121,13 +113,7 @@ Public Class Cross
     ''' Smaze spojeni OE cisla se skupinou (CROSS_Connection). Vraci True, kdyz bylo smazano.
     ''' </summary>
     Public Shared Function DeleteConnection(ByVal IDConnection As Integer) As Boolean
-        Dim cm As New SqlCommand("DELETE FROM CROSS_Connection WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDConnection)
-            Return cm.ExecuteNonQuery() > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Execute("DELETE FROM CROSS_Connection WHERE ID=@ID", "@ID", IDConnection) > 0
     End Function
 
     ''' <summary>

@@ -50,15 +50,7 @@ Public Class Minicross
     End Function
 
     Private Shared Sub Provest(ByVal Sql As String, ByVal ParamArray Hodnoty() As Object)
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            For i As Integer = 0 To Hodnoty.Length - 1
-                cm.Parameters.AddWithValue("@P" & i, Hodnoty(i))
-            Next
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute(Sql, Database.Poradi("@P", Hodnoty))
     End Sub
 
     Public Shared Function GetItem(ByVal ID As Integer) As MinicrossItem

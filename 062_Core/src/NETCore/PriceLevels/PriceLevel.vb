@@ -3,14 +3,8 @@ Namespace NETCore.PriceLevels
 Public Class PriceLevel
 
     Friend Shared Function Hodnota(ByVal Sql As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Object = cm.ExecuteScalar
-            Return If(IsDBNull(v), Nothing, v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar(Sql, "@ID", ID)
+        Return If(IsDBNull(v), Nothing, v)
     End Function
 
     Public Shared Function Name(ByVal ID As Integer) As String
@@ -24,13 +18,8 @@ Public Class PriceLevel
     ''' <summary>Referencni cenova hladina (Referencni=1); -1, kdyz zadna.</summary>
     Public Shared ReadOnly Property IDReferencePriceLevel As Integer
         Get
-            Dim cm As New SqlCommand("SELECT TOP 1 ID FROM GLOBAL_CenoveHladiny WHERE isnull(Referencni,0)=1 ORDER BY ID", Database.Connection)
-            Try
-                Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
-                Return If(v > 0, v, -1)
-            Finally
-                Database.Close(cm)
-            End Try
+            Dim v As Integer = CInt(Val(Database.Scalar("SELECT TOP 1 ID FROM GLOBAL_CenoveHladiny WHERE isnull(Referencni,0)=1 ORDER BY ID") & ""))
+            Return If(v > 0, v, -1)
         End Get
     End Property
 

@@ -32,27 +32,13 @@ Public Class Print
             End Try
         End Get
         Set(ByVal value As NastaveniSkladovyStitek)
-            Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET ID_Stitek=@Stitek, Stitek_Tisk1ks=@Jeden WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Stitek", value.IDLabel)
-                cm.Parameters.AddWithValue("@Jeden", If(value.Tisknout1ksStitku, 1, 0))
-                cm.Parameters.AddWithValue("@ID", IDProdukt)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE SKLAD_Produkty SET ID_Stitek=@Stitek, Stitek_Tisk1ks=@Jeden WHERE ID=@ID", "@Stitek", value.IDLabel, "@Jeden", If(value.Tisknout1ksStitku, 1, 0), "@ID", IDProdukt)
         End Set
     End Property
 
     Public Shared Function GetDefaultNastaveniSkladovyStitek() As NastaveniSkladovyStitek
-        Dim cm As New SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", 100018014)
-            Dim v = cm.ExecuteScalar & ""
-            Return New NastaveniSkladovyStitek With {.IDLabel = If(IsNumeric(v), CInt(v), -1)}
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v = Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@ID", "@ID", 100018014) & ""
+        Return New NastaveniSkladovyStitek With {.IDLabel = If(IsNumeric(v), CInt(v), -1)}
     End Function
 
 End Class

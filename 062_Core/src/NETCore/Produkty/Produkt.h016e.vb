@@ -5,23 +5,10 @@ Partial Public Class Produkt
     ''' <summary>Poznamka k vraceni zbozi produktu (SKLAD_Produkty.Info_VraceniZbozi), prazdna = bez poznamky.</summary>
     Public Shared Property PoznamkaKVraceniZbozi(ByVal IDProdukt As Integer) As String
         Get
-            Dim cm As New SqlCommand("SELECT isnull(Info_VraceniZbozi,'') FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", IDProdukt)
-                Return cm.ExecuteScalar & ""
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Database.Scalar("SELECT isnull(Info_VraceniZbozi,'') FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDProdukt) & ""
         End Get
         Set(ByVal value As String)
-            Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET Info_VraceniZbozi=@Value WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Value", value)
-                cm.Parameters.AddWithValue("@ID", IDProdukt)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE SKLAD_Produkty SET Info_VraceniZbozi=@Value WHERE ID=@ID", "@Value", value, "@ID", IDProdukt)
         End Set
     End Property
 End Class

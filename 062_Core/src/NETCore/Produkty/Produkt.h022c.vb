@@ -5,24 +5,11 @@ Namespace NETCore.Produkty
 Partial Public Class Produkt
 
     Private Shared Function Sloupec(ByVal IDProdukt As Integer, ByVal Nazev As String) As Object
-        Dim cm As New SqlCommand("SELECT " & Nazev & " FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDProdukt)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Nazev & " FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDProdukt)
     End Function
 
     Private Shared Sub ZapsatSloupec(ByVal IDProdukt As Integer, ByVal Nazev As String, ByVal Value As Object)
-        Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET " & Nazev & "=@V WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@V", Value)
-            cm.Parameters.AddWithValue("@ID", IDProdukt)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE SKLAD_Produkty SET " & Nazev & "=@V WHERE ID=@ID", "@V", Value, "@ID", IDProdukt)
     End Sub
 
     ''' <summary>
@@ -56,13 +43,7 @@ Partial Public Class Produkt
 
     ''' <summary>True, kdyz produkt nema na zadne skladove karte zadne mnozstvi (MJ_FIFO).</summary>
     Public Shared Function JeNulovyStav(ByVal IDProdukt As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT count(*) FROM SKLAD_Karty WHERE ID_Produkt=@ID AND isnull(MJ_FIFO,0)<>0", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDProdukt)
-            Return CInt(cm.ExecuteScalar) = 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT count(*) FROM SKLAD_Karty WHERE ID_Produkt=@ID AND isnull(MJ_FIFO,0)<>0", "@ID", IDProdukt)) = 0
     End Function
 
     ''' <summary>Produkt je archivovany (SKLAD_Produkty.Archivace = 1).</summary>
@@ -112,15 +93,7 @@ Partial Public Class Produkt
     End Sub
 
     Private Shared Sub Archivace(ByVal ID As Integer, ByVal Stav As Integer)
-        Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET Archivace=@S, Archivace_IDUzivatel=@U, Archivace_Datum=getdate() WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@S", Stav)
-            cm.Parameters.AddWithValue("@U", CurrentConnection.mdCurrent.User.ID)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE SKLAD_Produkty SET Archivace=@S, Archivace_IDUzivatel=@U, Archivace_Datum=getdate() WHERE ID=@ID", "@S", Stav, "@U", CurrentConnection.mdCurrent.User.ID, "@ID", ID)
     End Sub
 
 End Class

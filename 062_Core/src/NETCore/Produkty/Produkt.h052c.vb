@@ -6,13 +6,7 @@ Partial Public Class Produkt
     ''' <summary>Cizi kod produktu (SKLAD_Produkty.Cizi_Kod); "" kdyz neni.</summary>
     Public Shared ReadOnly Property CiziKodProduktu(ByVal IDProdukt As Integer) As String
         Get
-            Dim cm As New SqlCommand("SELECT Cizi_Kod FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", IDProdukt)
-                Return Trim(cm.ExecuteScalar & "")
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Trim(Database.Scalar("SELECT Cizi_Kod FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDProdukt) & "")
         End Get
     End Property
 

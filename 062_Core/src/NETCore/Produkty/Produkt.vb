@@ -8,36 +8,17 @@ Public Class Produkt
     ''' <summary>Karta produktu ID ma zamek cen (SKLAD_Produkty.Price_Locked = 1).</summary>
     Public Shared ReadOnly Property Price_LockedCen(ByVal ID As Integer) As Boolean
         Get
-            Dim cm As New SqlCommand("SELECT isnull(Price_Locked,0) FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Return Val(cm.ExecuteScalar & "") = 1
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Val(Database.Scalar("SELECT isnull(Price_Locked,0) FROM SKLAD_Produkty WHERE ID=@ID", "@ID", ID) & "") = 1
         End Get
     End Property
 
     ''' <summary>True, kdyz se u produktu evidují seriova cisla (SKLAD_Produkty.EvidovatSerioveCisla=1).</summary>
     Public Shared Property EvidovatSerioveCisla(ByVal IDProdukt As Integer) As Boolean
         Get
-            Dim cm As New SqlCommand("SELECT count(*) FROM SKLAD_Produkty WHERE ID=@ID AND isnull(EvidovatSerioveCisla,0)=1", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", IDProdukt)
-                Return CInt(cm.ExecuteScalar) > 0
-            Finally
-                Database.Close(cm)
-            End Try
+            Return CInt(Database.Scalar("SELECT count(*) FROM SKLAD_Produkty WHERE ID=@ID AND isnull(EvidovatSerioveCisla,0)=1", "@ID", IDProdukt)) > 0
         End Get
         Set(value As Boolean)
-            Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET EvidovatSerioveCisla=@E WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@E", If(value, 1, 0))
-                cm.Parameters.AddWithValue("@ID", IDProdukt)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE SKLAD_Produkty SET EvidovatSerioveCisla=@E WHERE ID=@ID", "@E", If(value, 1, 0), "@ID", IDProdukt)
         End Set
     End Property
 
@@ -57,23 +38,10 @@ Public Class Produkt
     ''' <summary>Kod (skladove cislo) produktu, SKLAD_Produkty.Kod_Zbozi; "" kdyz neni.</summary>
     Public Shared Property KodProduktu(ByVal IDProdukt As Integer) As String
         Get
-            Dim cm As New SqlCommand("SELECT Kod_Zbozi FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", IDProdukt)
-                Return Trim(cm.ExecuteScalar & "")
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Trim(Database.Scalar("SELECT Kod_Zbozi FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDProdukt) & "")
         End Get
         Set(ByVal value As String)
-            Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET Kod_Zbozi=@Kod WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Kod", value)
-                cm.Parameters.AddWithValue("@ID", IDProdukt)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE SKLAD_Produkty SET Kod_Zbozi=@Kod WHERE ID=@ID", "@Kod", value, "@ID", IDProdukt)
         End Set
     End Property
     ''' <summary>Vybrane produkty skupin (jeden na skupinu), pro dotaz na ceny.</summary>
@@ -114,55 +82,25 @@ Public Class Produkt
     Public Shared Function GetPriorizedProducts2(ByVal IDSkupiny As List(Of Integer), ByVal IDSklad As Integer) As PriorizedProducts
         Dim r As New PriorizedProducts
         For Each G In IDSkupiny
-            Dim cm As New SqlCommand("SELECT TOP 1 P.ID FROM SKLAD_Produkty P LEFT JOIN SKLAD_Karty K ON K.ID_Produkt=P.ID AND K.ID_Sklad=@S WHERE P.ID_Parent=@G ORDER BY isnull(K.MJ_FIFO,0) DESC, P.ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@S", IDSklad)
-                cm.Parameters.AddWithValue("@G", G)
-                Dim v = cm.ExecuteScalar
-                If v IsNot Nothing AndAlso Not IsDBNull(v) Then r.Add(G, CInt(v))
-            Finally
-                Database.Close(cm)
-            End Try
+            Dim v = Database.Scalar("SELECT TOP 1 P.ID FROM SKLAD_Produkty P LEFT JOIN SKLAD_Karty K ON K.ID_Produkt=P.ID AND K.ID_Sklad=@S WHERE P.ID_Parent=@G ORDER BY isnull(K.MJ_FIFO,0) DESC, P.ID", "@S", IDSklad, "@G", G)
+            If v IsNot Nothing AndAlso Not IsDBNull(v) Then r.Add(G, CInt(v))
         Next
         Return r
     End Function
 
     ''' <summary>Kod skupiny produktu IDProdukt a zkratka jeho dodavatele ("KOD ZKR").</summary>
     Public Shared Function KodSkupiny_ZkratkaDodavatele(ByVal IDProdukt As Integer) As String
-        Dim cm As New SqlCommand("SELECT isnull(S.Kod_Zbozi,'') + ' ' + isnull(K.JeDodavatel_Zkratka,'') FROM SKLAD_Produkty P LEFT JOIN SKLAD_Produkty S ON S.ID=P.ID_Parent LEFT JOIN SYSTEM_Kontakty K ON K.ID=P.ID_Dodavatel WHERE P.ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDProdukt)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Trim(Database.Scalar("SELECT isnull(S.Kod_Zbozi,'') + ' ' + isnull(K.JeDodavatel_Zkratka,'') FROM SKLAD_Produkty P LEFT JOIN SKLAD_Produkty S ON S.ID=P.ID_Parent LEFT JOIN SYSTEM_Kontakty K ON K.ID=P.ID_Dodavatel WHERE P.ID=@ID", "@ID", IDProdukt) & "")
     End Function
 
     ''' <summary>Odstrani vsechny vazane polozky (priplatky) produktu nebo skupiny ID.</summary>
     Public Shared Sub ChainedItemsClear(ByVal ID As Integer)
-        Dim cm As New SqlCommand("DELETE FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt=@ID", "@ID", ID)
     End Sub
 
     ''' <summary>Prida k produktu nebo skupine ID vazanou polozku IDVazany s cenou, mnozstvim a statem prijemce (-1 libovolny).</summary>
     Public Shared Sub ChainedItemsAdd(ByVal ID As Integer, ByVal IDVazany As Integer, ByVal Typ As ChainedItemType, ByVal Cena As Double, ByVal Mnozstvi As Double, ByVal IDStat As Integer)
-        Dim cm As New SqlCommand("INSERT INTO SKLAD_Produkty_VazaneProdukty (ID_Typ, ID_Produkt, ID_Produkt_Vazany, Cena, Mnozstvi, ID_StatPrijemce) VALUES (@Typ, @ID, @IDVazany, @Cena, @Mnozstvi, @Stat)", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Typ", CInt(Typ))
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@IDVazany", IDVazany)
-            cm.Parameters.AddWithValue("@Cena", Cena)
-            cm.Parameters.AddWithValue("@Mnozstvi", Mnozstvi)
-            cm.Parameters.AddWithValue("@Stat", IDStat)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("INSERT INTO SKLAD_Produkty_VazaneProdukty (ID_Typ, ID_Produkt, ID_Produkt_Vazany, Cena, Mnozstvi, ID_StatPrijemce) VALUES (@Typ, @ID, @IDVazany, @Cena, @Mnozstvi, @Stat)", "@Typ", CInt(Typ), "@ID", ID, "@IDVazany", IDVazany, "@Cena", Cena, "@Mnozstvi", Mnozstvi, "@Stat", IDStat)
     End Sub
 
     ''' <summary>Karty produktu skupiny IDSkupina (SKLAD_Produkty.ID_Parent); BezArchivu vynecha archivovane.</summary>

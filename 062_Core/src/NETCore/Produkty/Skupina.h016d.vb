@@ -13,14 +13,7 @@ Partial Public Class Skupina
             Return v
         End Get
         Set(ByVal value As Double)
-            Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET MinOrderMJ=@Value WHERE ID=@ID", NETCore.Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Value", value)
-                cm.Parameters.AddWithValue("@ID", IDSkupina)
-                cm.ExecuteNonQuery()
-            Finally
-                NETCore.Database.Close(cm)
-            End Try
+            NETCore.Database.Execute("UPDATE SKLAD_Produkty SET MinOrderMJ=@Value WHERE ID=@ID", "@Value", value, "@ID", IDSkupina)
         End Set
     End Property
 End Class

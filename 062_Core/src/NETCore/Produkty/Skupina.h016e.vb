@@ -26,13 +26,7 @@ Partial Public Class Skupina
     ''' <summary>Skupina ma rozklad na dily (CROSS_Rozklady vlastni karty, ID_Typ_Celek 1).</summary>
     Public Shared ReadOnly Property MaRozklad(ByVal IDSkupina As Integer) As Boolean
         Get
-            Dim cm As New SqlCommand("SELECT count(*) FROM CROSS_Rozklady WHERE ID_Celek=@ID AND ID_Typ_Celek=1", NETCore.Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", IDSkupina)
-                Return Val(cm.ExecuteScalar & "") > 0
-            Finally
-                NETCore.Database.Close(cm)
-            End Try
+            Return Val(NETCore.Database.Scalar("SELECT count(*) FROM CROSS_Rozklady WHERE ID_Celek=@ID AND ID_Typ_Celek=1", "@ID", IDSkupina) & "") > 0
         End Get
     End Property
 End Class

@@ -52,14 +52,8 @@ Partial Public Class Skupina
 
     ''' <summary>Profil zakladani skupin prirazeny uzivateli (bez profilu ProfileID -1).</summary>
     Public Shared Function USerCreateOptions(ByVal IDUzivatel As Integer) As CreateOptions
-        Dim cm As New SqlCommand("SELECT ID FROM SKLAD_Produkty_ProfilZalozeni WHERE ID_Uzivatel=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDUzivatel)
-            Dim o As Object = cm.ExecuteScalar
-            Return New CreateOptions(If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o)))
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim o As Object = Database.Scalar("SELECT ID FROM SKLAD_Produkty_ProfilZalozeni WHERE ID_Uzivatel=@ID", "@ID", IDUzivatel)
+        Return New CreateOptions(If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o)))
     End Function
 
     ''' <summary>Skupina ma nahrady nebo je nahradou jine (SKLAD_Produkty.Nahrady_Stav).</summary>
@@ -136,13 +130,7 @@ Partial Public Class Skupina
 
     ''' <summary>Skupina ma zapsanou nahradu nebo je nahradou jine (SKLAD_Produkty_Nahrady).</summary>
     Public Shared Function MaNahrady(ByVal IDSkupina As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT COUNT(*) FROM SKLAD_Produkty_Nahrady WHERE ID_Produkt=@ID OR ID_Nahrada=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDSkupina)
-            Return CInt(cm.ExecuteScalar) > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT COUNT(*) FROM SKLAD_Produkty_Nahrady WHERE ID_Produkt=@ID OR ID_Nahrada=@ID", "@ID", IDSkupina)) > 0
     End Function
 
     ''' <summary>Naplni vyber znackami katalogu (TECDOC_Brands: hodnota TecDoc_ID, text jmeno).</summary>

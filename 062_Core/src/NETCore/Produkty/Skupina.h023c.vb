@@ -7,13 +7,7 @@ Partial Public Class Skupina
     Public Shared Function GetIDInternalCode(ByVal Kod As String) As Integer
         Dim ID As Integer
         If Not Integer.TryParse(Trim(Kod & ""), ID) Then Return -1
-        Dim cm As New SqlCommand("SELECT count(*) FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return If(CInt(cm.ExecuteScalar) > 0, ID, -1)
-        Finally
-            Database.Close(cm)
-        End Try
+        Return If(CInt(Database.Scalar("SELECT count(*) FROM SKLAD_Produkty WHERE ID=@ID", "@ID", ID)) > 0, ID, -1)
     End Function
 End Class
 End Namespace

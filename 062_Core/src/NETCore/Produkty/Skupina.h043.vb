@@ -5,24 +5,11 @@ Namespace NETCore.Produkty
 Partial Public Class Skupina
 
     Private Shared Function CistZamek(ByVal Sloupec As String, ByVal IDSkupina As Integer) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDSkupina)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDSkupina)
     End Function
 
     Private Shared Sub ZapsatZamek(ByVal Sloupec As String, ByVal IDSkupina As Integer, ByVal Hodnota As Object)
-        Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET " & Sloupec & "=@V WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDSkupina)
-            cm.Parameters.AddWithValue("@V", Hodnota)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE SKLAD_Produkty SET " & Sloupec & "=@V WHERE ID=@ID", "@ID", IDSkupina, "@V", Hodnota)
     End Sub
 
     ''' <summary>Ceny skupiny jsou zamceny proti generatorum a importum.</summary>

@@ -21,24 +21,11 @@ Public Class Skupina
     ''' </summary>
     Public Shared Property IDNazev(ByVal IDSkupina As Integer) As Integer
         Get
-            Dim cm As New SqlCommand("SELECT isnull(ID_Nazev,-1) FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", IDSkupina)
-                Dim o As Object = cm.ExecuteScalar
-                Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
-            Finally
-                Database.Close(cm)
-            End Try
+            Dim o As Object = Database.Scalar("SELECT isnull(ID_Nazev,-1) FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDSkupina)
+            Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
         End Get
         Set(ByVal value As Integer)
-            Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET ID_Nazev=@Nazev WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Nazev", value)
-                cm.Parameters.AddWithValue("@ID", IDSkupina)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE SKLAD_Produkty SET ID_Nazev=@Nazev WHERE ID=@ID", "@Nazev", value, "@ID", IDSkupina)
         End Set
     End Property
 
@@ -57,29 +44,16 @@ Public Class Skupina
     ''' </summary>
     Public Shared Sub Delete(ByVal IDSkupina As Integer, ByVal Ask As Boolean)
         If Not Database.DeleteRecord("SKLAD_Produkty", IDSkupina, Ask) Then Exit Sub
-        Dim cm As New SqlCommand("DELETE FROM CROSS_Connection WHERE ID_Produkt=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDSkupina)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM CROSS_Connection WHERE ID_Produkt=@ID", "@ID", IDSkupina)
     End Sub
 
     ''' <summary>
     ''' ID skupiny podle kodu zbozi a znacky (TecDoc_BrandName), nebo -1.
     ''' </summary>
     Public Shared Function GetID(ByVal KodSkupiny As String, ByVal Znacka As String) As Integer
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod AND isnull(TecDoc_BrandName,'')=@Znacka ORDER BY ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Kod", Trim(KodSkupiny & ""))
-            cm.Parameters.AddWithValue("@Znacka", Trim(Znacka & ""))
-            Dim o As Object = cm.ExecuteScalar
-            If o Is Nothing OrElse IsDBNull(o) Then Return -1
-            Return CInt(o)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim o As Object = Database.Scalar("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod AND isnull(TecDoc_BrandName,'')=@Znacka ORDER BY ID", "@Kod", Trim(KodSkupiny & ""), "@Znacka", Trim(Znacka & ""))
+        If o Is Nothing OrElse IsDBNull(o) Then Return -1
+        Return CInt(o)
     End Function
 
     ''' <summary>Kod skupiny v katalogu TecDoc (SKLAD_Produkty.TecDoc_Kod_Pair).</summary>
@@ -106,13 +80,7 @@ Public Class Skupina
     End Property
 
     Private Shared Function Hodnota(ByVal Sloupec As String, ByVal IDSkupina As Integer) As Object
-        Dim Cmd As New SqlCommand("SELECT " & Sloupec & " FROM SKLAD_Produkty WITH (NOLOCK) WHERE ID=@ID", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@ID", IDSkupina)
-            Return Cmd.ExecuteScalar
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        Return NETCore.Database.Scalar("SELECT " & Sloupec & " FROM SKLAD_Produkty WITH (NOLOCK) WHERE ID=@ID", "@ID", IDSkupina)
     End Function
 
     ''' <summary>Skupina je archivovana (SKLAD_Produkty.Archivace = 1).</summary>
@@ -133,29 +101,14 @@ Public Class Skupina
     End Sub
 
     Private Shared Sub NastavitArchivaci(ByVal IDSkupina As Integer, ByVal Archivace As Integer)
-        Dim Cmd As New SqlCommand("UPDATE SKLAD_Produkty SET Archivace=@Archivace WHERE ID=@ID", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@Archivace", Archivace)
-            Cmd.Parameters.AddWithValue("@ID", IDSkupina)
-            Cmd.ExecuteNonQuery()
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        NETCore.Database.Execute("UPDATE SKLAD_Produkty SET Archivace=@Archivace WHERE ID=@ID", "@Archivace", Archivace, "@ID", IDSkupina)
     End Sub
 
     ''' <summary>ID skupiny s kodem a znackou mimo skupinu BezIDSkupiny; -1 kdyz neni.</summary>
     Public Shared Function GetID(ByVal KodSkupiny As String, ByVal Znacka As String, ByVal BezIDSkupiny As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod AND isnull(TecDoc_BrandName,'')=@Znacka AND ID<>@ID ORDER BY ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Kod", Trim(KodSkupiny & ""))
-            cm.Parameters.AddWithValue("@Znacka", Trim(Znacka & ""))
-            cm.Parameters.AddWithValue("@ID", BezIDSkupiny)
-            Dim o As Object = cm.ExecuteScalar
-            If o Is Nothing OrElse IsDBNull(o) Then Return -1
-            Return CInt(o)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim o As Object = Database.Scalar("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod AND isnull(TecDoc_BrandName,'')=@Znacka AND ID<>@ID ORDER BY ID", "@Kod", Trim(KodSkupiny & ""), "@Znacka", Trim(Znacka & ""), "@ID", BezIDSkupiny)
+        If o Is Nothing OrElse IsDBNull(o) Then Return -1
+        Return CInt(o)
     End Function
 
     ''' <summary>Datum vzniku skupiny (SKLAD_Produkty.DatumVzniku).</summary>
@@ -199,14 +152,7 @@ Public Class Skupina
     End Property
 
     Private Shared Sub Zapsat(ByVal Sloupec As String, ByVal IDSkupina As Integer, ByVal value As Object)
-        Dim Cmd As New SqlCommand("UPDATE SKLAD_Produkty SET " & Sloupec & "=@Hodnota WHERE ID=@ID", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@Hodnota", value)
-            Cmd.Parameters.AddWithValue("@ID", IDSkupina)
-            Cmd.ExecuteNonQuery()
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        NETCore.Database.Execute("UPDATE SKLAD_Produkty SET " & Sloupec & "=@Hodnota WHERE ID=@ID", "@Hodnota", value, "@ID", IDSkupina)
     End Sub
 
     ''' <summary>Bodova hodnota nakupu skupiny v bonusovem programu (SKLAD_Produkty.BonusovySystem_BodovaHodnotaNakup); bez ni 0.</summary>

@@ -8,39 +8,18 @@ Public Class Sluzba
 
     ''' <summary>ID karty sluzby s kodem Kod (krome BezIDSluzby), nebo -1.</summary>
     Public Shared Function GetID(ByVal Kod As String, ByVal BezIDSluzby As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE isnull(Je_Sluzba,0)=1 AND Kod_Zbozi=@Kod AND ID<>@Bez ORDER BY ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Kod", Trim(Kod & ""))
-            cm.Parameters.AddWithValue("@Bez", BezIDSluzby)
-            Dim o As Object = cm.ExecuteScalar
-            If o Is Nothing OrElse IsDBNull(o) Then Return -1
-            Return CInt(o)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim o As Object = Database.Scalar("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE isnull(Je_Sluzba,0)=1 AND Kod_Zbozi=@Kod AND ID<>@Bez ORDER BY ID", "@Kod", Trim(Kod & ""), "@Bez", BezIDSluzby)
+        If o Is Nothing OrElse IsDBNull(o) Then Return -1
+        Return CInt(o)
     End Function
 
     ''' <summary>Zalozi kartu sluzby s kodem, nazvem a popisem; vraci jeji ID.</summary>
     Public Shared Function Create(ByVal Kod As String, ByVal Nazev As String, ByVal Popis As String) As Integer
-        Dim cm As New SqlCommand("INSERT INTO SKLAD_Produkty (Kod_Zbozi, Nazev_2, Popis, Je_Sluzba, ID_Level) VALUES (@Kod, @Nazev, @Popis, 1, 1); SELECT SCOPE_IDENTITY()", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Kod", Trim(Kod & ""))
-            cm.Parameters.AddWithValue("@Nazev", Trim(Nazev & ""))
-            cm.Parameters.AddWithValue("@Popis", Popis & "")
-            Return CInt(cm.ExecuteScalar)
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("INSERT INTO SKLAD_Produkty (Kod_Zbozi, Nazev_2, Popis, Je_Sluzba, ID_Level) VALUES (@Kod, @Nazev, @Popis, 1, 1); SELECT SCOPE_IDENTITY()", "@Kod", Trim(Kod & ""), "@Nazev", Trim(Nazev & ""), "@Popis", Popis & ""))
     End Function
     ''' <summary>Nazev karty sluzby IDSluzba (SKLAD_Produkty.Nazev_2); prazdny, kdyz karta neni.</summary>
     Public Shared Function Nazev(ByVal IDSluzba As Integer) As String
-        Dim cm As New SqlCommand("SELECT Nazev_2 FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDSluzba)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Trim(Database.Scalar("SELECT Nazev_2 FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDSluzba) & "")
     End Function
 End Class
 End Namespace

@@ -10,14 +10,8 @@ Partial Public Class Struktura
 
     ''' <summary>Sortiment, do ktereho patri nazev IDNazev (SKLAD_CIS_Nazvy.ID_Sortiment); bez nej -1.</summary>
     Public Shared Function IDSortiment(ByVal IDNazev As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(ID_Sortiment,-1) FROM SKLAD_CIS_Nazvy WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDNazev)
-            Dim o As Object = cm.ExecuteScalar
-            Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim o As Object = Database.Scalar("SELECT isnull(ID_Sortiment,-1) FROM SKLAD_CIS_Nazvy WHERE ID=@ID", "@ID", IDNazev)
+        Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
     End Function
 
 End Class

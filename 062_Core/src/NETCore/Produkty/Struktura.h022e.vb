@@ -9,14 +9,7 @@ Namespace NETCore.Produkty
 Partial Public Class Struktura
 
     Private Shared Sub Zapsat(ByVal Tabulka As String, ByVal Sloupec As String, ByVal ID As Integer, ByVal Hodnota As Object)
-        Dim cm As New SqlCommand("UPDATE " & Tabulka & " SET " & Sloupec & "=@V WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@V", Hodnota)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE " & Tabulka & " SET " & Sloupec & "=@V WHERE ID=@ID", "@ID", ID, "@V", Hodnota)
     End Sub
 
     ''' <summary>Prvni spravce skupiny/podskupiny (ID_Manager).</summary>
@@ -87,15 +80,7 @@ Partial Public Class Struktura
     End Function
 
     Private Shared Function Pocet(ByVal SQL As String, ByVal Nazev As String, ByVal IDSkupina As Integer, ByVal ExceptID As Integer) As Integer
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Nazev", Nazev)
-            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
-            cm.Parameters.AddWithValue("@ID", ExceptID)
-            Return CInt(cm.ExecuteScalar())
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar(SQL, "@Nazev", Nazev, "@Skupina", IDSkupina, "@ID", ExceptID))
     End Function
 
 End Class

@@ -8,14 +8,7 @@ Namespace NETCore.Produkty
 Partial Public Class Struktura
 
     Private Shared Sub ZapsatRC(ByVal Tabulka As String, ByVal Sloupec As String, ByVal ID As Integer, ByVal Hodnota As Integer)
-        Dim cm As New SqlCommand("UPDATE " & Tabulka & " SET " & Sloupec & "=@V WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@V", Hodnota)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE " & Tabulka & " SET " & Sloupec & "=@V WHERE ID=@ID", "@ID", ID, "@V", Hodnota)
     End Sub
 
     Private Shared Function SloupecRC(ByVal Level As Core.Shared.NETCore.Ceny.Enums.RefferencePriceLevel) As String

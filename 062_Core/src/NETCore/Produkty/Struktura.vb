@@ -9,13 +9,7 @@ Public Class Struktura
     ''' <summary>Nazev sortimentu (SKLAD_CIS_Sortimenty.Nazev); "" kdyz neni.</summary>
     Public Shared Property NazevSortimentu(ByVal IDSortiment As Integer) As String
         Get
-            Dim cm As New SqlCommand("SELECT Nazev FROM SKLAD_CIS_Sortimenty WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", IDSortiment)
-                Return Trim(cm.ExecuteScalar & "")
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Trim(Database.Scalar("SELECT Nazev FROM SKLAD_CIS_Sortimenty WHERE ID=@ID", "@ID", IDSortiment) & "")
         End Get
         Set(value As String)
             Prikaz("UPDATE SKLAD_CIS_Sortimenty SET Nazev=@Nazev WHERE ID=@ID", IDSortiment, -1, value)
@@ -37,14 +31,7 @@ Public Class Struktura
         ID = Najit("SELECT ID FROM SKLAD_CIS_Sortimenty WHERE ID_Skupina=@ID AND Nazev=@Nazev", "INSERT INTO SKLAD_CIS_Sortimenty (ID_Skupina, Nazev) VALUES (@ID, @Nazev)", Sortiment, ID)
         If Trim(Nazev & "") = "" Then Return ID
         Dim IDNazev As Integer = Najit("SELECT ID FROM SKLAD_CIS_Nazvy WHERE Nazev=@Nazev", "INSERT INTO SKLAD_CIS_Nazvy (Nazev) VALUES (@Nazev)", Nazev, ID)
-        Dim cm As New SqlCommand("UPDATE SKLAD_CIS_Nazvy SET ID_Sortiment=@ID WHERE ID=@IDNazev", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@IDNazev", IDNazev)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE SKLAD_CIS_Nazvy SET ID_Sortiment=@ID WHERE ID=@IDNazev", "@ID", ID, "@IDNazev", IDNazev)
         Return IDNazev
     End Function
 
@@ -67,15 +54,7 @@ Public Class Struktura
 
     ''' <summary>Provede prikaz s parametry @ID, @Cil a @Nazev; vraci prvni hodnotu vysledku.</summary>
     Private Shared Function Prikaz(ByVal SQL As String, ByVal ID As Integer, ByVal Cil As Integer, Optional ByVal Nazev As String = "") As Object
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@Cil", Cil)
-            cm.Parameters.AddWithValue("@Nazev", Trim(Nazev & ""))
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar(SQL, "@ID", ID, "@Cil", Cil, "@Nazev", Trim(Nazev & ""))
     End Function
 
     ''' <summary>Skupina (uroven 1) nad podskupinou IDPodskupina; -1 kdyz neni. Zapis podskupinu prevesi.</summary>

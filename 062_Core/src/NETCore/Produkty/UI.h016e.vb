@@ -13,13 +13,7 @@ Partial Public Class UI
     End Function
 
     Private Shared Function KatalogHodnota(ByVal Sloupec As String, ByVal IDProdukt As Integer) As String
-        Dim cm As New SqlCommand("SELECT isnull(" & Sloupec & ",'') FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDProdukt)
-            Return cm.ExecuteScalar & ""
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT isnull(" & Sloupec & ",'') FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDProdukt) & ""
     End Function
 End Class
 End Namespace

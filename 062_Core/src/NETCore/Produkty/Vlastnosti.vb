@@ -5,13 +5,7 @@ Namespace NETCore.Produkty
 Public Class Vlastnosti
     ''' <summary>Vychozi merna jednotka vlastnosti (SKLAD_CIS_Vlastnosti.ID_MernaJadnotka); bez ni -1.</summary>
     Public Shared Function IDMernaJednotka(ByVal IDVlastnost As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(ID_MernaJadnotka,-1) FROM SKLAD_CIS_Vlastnosti WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDVlastnost)
-            Return CInt(Val(cm.ExecuteScalar & ""))
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Val(Database.Scalar("SELECT isnull(ID_MernaJadnotka,-1) FROM SKLAD_CIS_Vlastnosti WHERE ID=@ID", "@ID", IDVlastnost) & ""))
     End Function
 End Class
 End Namespace

@@ -44,14 +44,7 @@ Public Class Item
     End Function
 
     Private Shared Function Hodnota(ByVal Sql As String, ByVal ID As Integer, Optional ByVal IDUser As Integer = -1) As Object
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@IDUser", IDUser)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar(Sql, "@ID", ID, "@IDUser", IDUser)
     End Function
 
     ''' <summary>Partner ukolu; -1, kdyz zadny neni.</summary>

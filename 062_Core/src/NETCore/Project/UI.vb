@@ -32,13 +32,7 @@ Public Class UI
     End Sub
 
     Private Shared Function Nazev(ByVal Sql As String, ByVal ID As Integer) As String
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Trim(Database.Scalar(Sql, "@ID", ID) & "")
     End Function
 
     Public Shared Function TaskItemGroupName(ByVal ID As Integer) As String

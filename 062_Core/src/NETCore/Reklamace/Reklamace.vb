@@ -16,24 +16,11 @@ Public Class Reklamace
     End Property
 
     Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlClient.SqlCommand("SELECT " & Sloupec & " FROM REKLAMACE WITH (NOLOCK) WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM REKLAMACE WITH (NOLOCK) WHERE ID=@ID", "@ID", ID)
     End Function
 
     Private Shared Sub Nastav(ByVal Sloupec As String, ByVal ID As Integer, ByVal Value As Object)
-        Dim cm As New SqlClient.SqlCommand("UPDATE REKLAMACE SET " & Sloupec & "=@Value WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Value", Value)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE REKLAMACE SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
     End Sub
 
     Private Shared Function Cislo(ByVal Sloupec As String, ByVal ID As Integer) As Integer

@@ -21,15 +21,7 @@ Public Class DBTriggerController
     End Sub
 
     Private Shared Sub Zapsat(ByVal SQL As String, ByVal ID As Integer, ByVal Druh As TriggerExceptions)
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@Druh", CInt(Druh))
-            cm.Parameters.AddWithValue("@Uzivatel", CurrentConnection.mdCurrent.User.ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute(SQL, "@ID", ID, "@Druh", CInt(Druh), "@Uzivatel", CurrentConnection.mdCurrent.User.ID)
     End Sub
 End Class
 End Namespace

@@ -31,14 +31,7 @@ Public Class UIServiceTools
             If Math.Abs(Stav - Pohyby) < 0.0001 Then Continue For
             Rozdily.AppendLine(ID & ": " & Stav & " / " & Pohyby)
             If Opravit Then
-                Dim up As New SqlCommand("UPDATE SKLAD_Karty SET MJ_FIFO=@Stav WHERE ID=@ID", Database.Connection)
-                Try
-                    up.Parameters.AddWithValue("@Stav", Pohyby)
-                    up.Parameters.AddWithValue("@ID", ID)
-                    up.ExecuteNonQuery()
-                Finally
-                    Database.Close(up)
-                End Try
+                Database.Execute("UPDATE SKLAD_Karty SET MJ_FIFO=@Stav WHERE ID=@ID", "@Stav", Pohyby, "@ID", ID)
             End If
         Next
         If Rozdily.Length = 0 Then

@@ -28,13 +28,7 @@ Partial Public Class Stredisko
     End Function
 
     Private Shared Function Hodnota(ByVal Sloupec As String, ByVal IDStredisko As Integer) As String
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDStredisko)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Trim(Database.Scalar("SELECT " & Sloupec & " FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", "@ID", IDStredisko) & "")
     End Function
 End Class
 End Namespace

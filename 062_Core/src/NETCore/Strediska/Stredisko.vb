@@ -33,15 +33,9 @@ Public Class Stredisko
 
     ''' <summary>Sklad, na ktery stredisko prijima reklamovane zbozi (PROVOZOVNY_CIS_Strediska.ID_SkladReklamace); -1 zadny.</summary>
     Public Shared Function IDSkladReklamace(ByVal IDStredisko As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(ID_SkladReklamace,-1) FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDStredisko)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT isnull(ID_SkladReklamace,-1) FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", "@ID", IDStredisko)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
     End Function
 
     ''' <summary>Sklad vraceneho zbozi strediska (ID_SkladVraceneZbozi); -1 zadny.</summary>
@@ -55,15 +49,9 @@ Public Class Stredisko
     End Function
 
     Private Shared Function SkladStrediska(ByVal Sloupec As String, ByVal IDStredisko As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(" & Sloupec & ",-1) FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDStredisko)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT isnull(" & Sloupec & ",-1) FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", "@ID", IDStredisko)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
     End Function
 
     ''' <summary>Nazev strediska (bez cisla).</summary>
@@ -76,13 +64,7 @@ Public Class Stredisko
     ''' <summary>Cislo strediska (PROVOZOVNY_CIS_Strediska.Number); "" kdyz stredisko neni.</summary>
     Public Shared ReadOnly Property CisloStrediska(ByVal ID As Integer) As String
         Get
-            Dim cm As New SqlCommand("SELECT Number FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Return Trim(cm.ExecuteScalar() & "")
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Trim(Database.Scalar("SELECT Number FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", "@ID", ID) & "")
         End Get
     End Property
 End Class

@@ -82,14 +82,8 @@ Public Class UI
     ''' <summary>Schema strediska IDStredisko; nenastavene nebo nezname = modre.</summary>
     Public Shared Function BranchScheme(ByVal IDStredisko As Integer) As BranchColorSchemeInfo
         Dim Info As New BranchColorSchemeInfo
-        Dim cm As New SqlCommand("SELECT ColorScheme FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDStredisko)
-            Dim Hodnota As Object = cm.ExecuteScalar
-            If Hodnota IsNot Nothing AndAlso Not IsDBNull(Hodnota) AndAlso [Enum].IsDefined(GetType(BranchColorSchemes), CInt(Hodnota)) Then Info.Scheme = CType(CInt(Hodnota), BranchColorSchemes)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim Hodnota As Object = Database.Scalar("SELECT ColorScheme FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", "@ID", IDStredisko)
+        If Hodnota IsNot Nothing AndAlso Not IsDBNull(Hodnota) AndAlso [Enum].IsDefined(GetType(BranchColorSchemes), CInt(Hodnota)) Then Info.Scheme = CType(CInt(Hodnota), BranchColorSchemes)
         Dim Zaklad As Color
         Select Case Info.Scheme
             Case BranchColorSchemes.CSch_HGreenCyan : Zaklad = Color.FromArgb(0, 150, 136)

@@ -20,13 +20,7 @@ Public Class Group
     End Function
 
     Public Shared Function NazevSkupiny(ByVal ID As Integer) As String
-        Dim cm As New SqlCommand("SELECT Login FROM UZIVATELE_Ucty with (nolock) WHERE ID=@ID", Database.Connection)
-        cm.Parameters.AddWithValue("@ID", ID)
-        Try
-            Return Trim(cm.ExecuteScalar() & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Trim(Database.Scalar("SELECT Login FROM UZIVATELE_Ucty with (nolock) WHERE ID=@ID", "@ID", ID) & "")
     End Function
 
 End Class

@@ -101,14 +101,7 @@ Public Class UI
             If f.ShowDialog <> DialogResult.OK Then Return False
             Heslo = t.Text
         End Using
-        Dim cm As New SqlCommand("SELECT count(*) FROM UZIVATELE_Ucty WHERE ID_Uzivatel=@ID AND isnull(Heslo,'')=@Heslo", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", CurrentConnection.mdCurrent.User.ID)
-            cm.Parameters.AddWithValue("@Heslo", Heslo)
-            Return CInt(cm.ExecuteScalar) > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT count(*) FROM UZIVATELE_Ucty WHERE ID_Uzivatel=@ID AND isnull(Heslo,'')=@Heslo", "@ID", CurrentConnection.mdCurrent.User.ID, "@Heslo", Heslo)) > 0
     End Function
 
     ''' <summary>Okno s vyberem uzivatele (v_UZIVATELE_Seznam); vraci jeho ID, nebo -1 pri zruseni.</summary>

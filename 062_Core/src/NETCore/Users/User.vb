@@ -9,15 +9,9 @@ Public Class User
     ''' Jmeno osoby (prijmeni a jmeno, v_UZIVATELE_Seznam.Uzivatel); NotFound, kdyz osoba neni.
     ''' </summary>
     Public Shared Function JmenoUzivatele(ByVal IDUser As Integer, Optional ByVal NotFound As String = "") As String
-        Dim cm As New SqlCommand("SELECT Uzivatel FROM v_UZIVATELE_Seznam WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDUser)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return NotFound
-            Return CStr(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT Uzivatel FROM v_UZIVATELE_Seznam WHERE ID=@ID", "@ID", IDUser)
+        If v Is Nothing OrElse IsDBNull(v) Then Return NotFound
+        Return CStr(v)
     End Function
 #End Region
 
@@ -26,15 +20,9 @@ Public Class User
     ''' Stredisko uzivatele (UZIVATELE.set_ID_Stredisko); -1, kdyz neni nastaveno.
     ''' </summary>
     Public Shared Function IDStredisko(ByVal IDUser As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(set_ID_Stredisko,-1) FROM UZIVATELE with (nolock) WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDUser)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT isnull(set_ID_Stredisko,-1) FROM UZIVATELE with (nolock) WHERE ID=@ID", "@ID", IDUser)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
     End Function
 
     ''' <summary>
@@ -43,15 +31,9 @@ Public Class User
     ''' </summary>
     Public Shared Function IDSklad(ByVal IDUser As Integer) As Integer
         Dim Stredisko As Integer = IDStredisko(IDUser)
-        Dim cm As New SqlCommand("SELECT min(ID_Sklad) FROM PROVOZOVNY_Strediska_Sklady with (nolock) WHERE ID_Stredisko=@ID_Stredisko", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID_Stredisko", Stredisko)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT min(ID_Sklad) FROM PROVOZOVNY_Strediska_Sklady with (nolock) WHERE ID_Stredisko=@ID_Stredisko", "@ID_Stredisko", Stredisko)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
     End Function
 #End Region
 
@@ -67,15 +49,7 @@ Public Class User
     ''' </summary>
     Public Shared Sub SaveLogIn()
         If iIDLogin > 0 Then SaveLogOut()
-        Dim cm As New SqlCommand("INSERT INTO _Sysevents_Users (ID_Uzivatel, AppType, State, Datum, Stanice) VALUES (@ID_Uzivatel, @AppType, 1, getdate(), @Stanice); SELECT SCOPE_IDENTITY()", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID_Uzivatel", Core.CurrentConnection.mdCurrent.User.ID)
-            cm.Parameters.AddWithValue("@AppType", CInt(Licencing.UI.AppType.AP_IXLEZA))
-            cm.Parameters.AddWithValue("@Stanice", Environment.MachineName)
-            iIDLogin = CInt(cm.ExecuteScalar)
-        Finally
-            Database.Close(cm)
-        End Try
+        iIDLogin = CInt(Database.Scalar("INSERT INTO _Sysevents_Users (ID_Uzivatel, AppType, State, Datum, Stanice) VALUES (@ID_Uzivatel, @AppType, 1, getdate(), @Stanice); SELECT SCOPE_IDENTITY()", "@ID_Uzivatel", Core.CurrentConnection.mdCurrent.User.ID, "@AppType", CInt(Licencing.UI.AppType.AP_IXLEZA), "@Stanice", Environment.MachineName))
     End Sub
 
     ''' <summary>
@@ -83,14 +57,8 @@ Public Class User
     ''' </summary>
     Public Shared Sub SaveLogOut()
         If iIDLogin <= 0 Then Exit Sub
-        Dim cm As New SqlCommand("DELETE FROM _Sysevents_Users WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", iIDLogin)
-            cm.ExecuteNonQuery()
-            iIDLogin = -1
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM _Sysevents_Users WHERE ID=@ID", "@ID", iIDLogin)
+        iIDLogin = -1
     End Sub
 #End Region
 
@@ -110,13 +78,7 @@ Public Class User
 
     ''' <summary>True, kdyz osoba ID je uzivatelem systemu (UZIVATELE.Je_Uzivatel).</summary>
     Public Shared Function JeUzivatel(ByVal ID As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT isnull(Je_Uzivatel,0) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return Val(cm.ExecuteScalar & "") = 1
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT isnull(Je_Uzivatel,0) FROM UZIVATELE WHERE ID=@ID", "@ID", ID) & "") = 1
     End Function
 
     ''' <summary>Aktivni karta uzivatele ma Je_Uzivatel_Aktivni = 1 a neni archivovana (Archivace).</summary>
@@ -139,24 +101,11 @@ Public Class User
 
     ''' <summary>Archivuje kartu uzivatele: uzivatel se uz neprihlasi.</summary>
     Public Shared Sub Archivovat(ByVal ID As Integer, ByVal Duvod As String)
-        Dim cm As New SqlCommand("UPDATE UZIVATELE SET Je_Uzivatel_Aktivni=0, Archivace=1, Uziv_ArchivovalID=@Kdo, Uziv_DatumArchivace=getdate() WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Kdo", CurrentConnection.mdCurrent.User.ID)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE UZIVATELE SET Je_Uzivatel_Aktivni=0, Archivace=1, Uziv_ArchivovalID=@Kdo, Uziv_DatumArchivace=getdate() WHERE ID=@ID", "@Kdo", CurrentConnection.mdCurrent.User.ID, "@ID", ID)
     End Sub
 
     Public Shared Sub Aktivovat(ByVal ID As Integer)
-        Dim cm As New SqlCommand("UPDATE UZIVATELE SET Je_Uzivatel_Aktivni=1, Archivace=0, Uziv_ArchivovalID=NULL, Uziv_DatumArchivace=NULL WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE UZIVATELE SET Je_Uzivatel_Aktivni=1, Archivace=0, Uziv_ArchivovalID=NULL, Uziv_DatumArchivace=NULL WHERE ID=@ID", "@ID", ID)
     End Sub
 
     ''' <summary>
@@ -459,29 +408,16 @@ Public Class User
 
     ''' <summary>Role uzivatele (UZIVATELE.ID_Role); -1, kdyz nema zadnou.</summary>
     Public Shared Function IDRole(ByVal IDUser As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(ID_Role,-1) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDUser)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT isnull(ID_Role,-1) FROM UZIVATELE WHERE ID=@ID", "@ID", IDUser)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
     End Function
 
     ''' <summary>Volba role uzivatele v sekci (UZIVATELE_Role_Sekce); bez zaznamu plny pristup.</summary>
     Public Shared Function RoleOption(ByVal IDUser As Integer, ByVal Sekce As RoleSectionFilter) As RoleSectionOption
-        Dim cm As New SqlCommand("SELECT ID_Volba FROM UZIVATELE_Role_Sekce WHERE ID_Role=@Role AND ID_Sekce=@Sekce", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Role", IDRole(IDUser))
-            cm.Parameters.AddWithValue("@Sekce", CInt(Sekce))
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return RoleSectionOption.Plny_pristup
-            Return CType(CInt(v), RoleSectionOption)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT ID_Volba FROM UZIVATELE_Role_Sekce WHERE ID_Role=@Role AND ID_Sekce=@Sekce", "@Role", IDRole(IDUser), "@Sekce", CInt(Sekce))
+        If v Is Nothing OrElse IsDBNull(v) Then Return RoleSectionOption.Plny_pristup
+        Return CType(CInt(v), RoleSectionOption)
     End Function
 
     ''' <summary>
@@ -507,13 +443,7 @@ Public Class User
 
     ''' <summary>Vidi uzivatel jen informace svych partneru (UZIVATELE_Role.ViewOwnPartnerInformations); bez role ne.</summary>
     Public Shared Function ViewOwnPartnerInformations(ByVal IDUser As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT isnull(R.ViewOwnPartnerInformations,0) FROM UZIVATELE_Role R INNER JOIN UZIVATELE U ON U.ID_Role=R.ID WHERE U.ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDUser)
-            Return Val(cm.ExecuteScalar & "") <> 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT isnull(R.ViewOwnPartnerInformations,0) FROM UZIVATELE_Role R INNER JOIN UZIVATELE U ON U.ID_Role=R.ID WHERE U.ID=@ID", "@ID", IDUser) & "") <> 0
     End Function
 
     ''' <summary>Co role uzivatele skryva v cenach; bez role nic.</summary>
@@ -540,13 +470,7 @@ Public Class User
     ''' <summary>True, kdyz prihlaseny uzivatel vidi vsechna strediska (UZIVATELE.set_VsechnaStrediska=1).</summary>
     Public Shared ReadOnly Property ZobrazitVsechnaStrediska As Boolean
         Get
-            Dim cm As New SqlCommand("SELECT count(*) FROM UZIVATELE WHERE ID=@ID AND isnull(set_VsechnaStrediska,0)=1", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", CurrentConnection.mdCurrent.User.ID)
-                Return CInt(cm.ExecuteScalar) > 0
-            Finally
-                Database.Close(cm)
-            End Try
+            Return CInt(Database.Scalar("SELECT count(*) FROM UZIVATELE WHERE ID=@ID AND isnull(set_VsechnaStrediska,0)=1", "@ID", CurrentConnection.mdCurrent.User.ID)) > 0
         End Get
     End Property
 #End Region
@@ -559,36 +483,18 @@ Public Class User
     ''' <summary>Prihlaseny uzivatel ma pokladnu (UZIVATELE.Is_Pokladna = 1).</summary>
     Public Shared ReadOnly Property MaPokladnu As Boolean
         Get
-            Dim cm As New SqlCommand("SELECT isnull(Is_Pokladna,0) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", CurrentConnection.mdCurrent.User.ID)
-                Return Val(cm.ExecuteScalar & "") = 1
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Val(Database.Scalar("SELECT isnull(Is_Pokladna,0) FROM UZIVATELE WHERE ID=@ID", "@ID", CurrentConnection.mdCurrent.User.ID) & "") = 1
         End Get
     End Property
 
     ''' <summary>Uzivatel IDUzivatel smi menit stredisko (UZIVATELE.PovolitZmenuStrediska = 1).</summary>
     Public Shared Function PovolitZmenuStrediska(ByVal IDUzivatel As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT isnull(PovolitZmenuStrediska,0) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDUzivatel)
-            Return Val(cm.ExecuteScalar & "") = 1
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT isnull(PovolitZmenuStrediska,0) FROM UZIVATELE WHERE ID=@ID", "@ID", IDUzivatel) & "") = 1
     End Function
 
     ''' <summary>Uzivatel IDUzivatel smi menit sklad (UZIVATELE.PovolitZmenuSkladu = 1).</summary>
     Public Shared Function PovolitZmenuSkladu(ByVal IDUzivatel As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT isnull(PovolitZmenuSkladu,0) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDUzivatel)
-            Return Val(cm.ExecuteScalar & "") = 1
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT isnull(PovolitZmenuSkladu,0) FROM UZIVATELE WHERE ID=@ID", "@ID", IDUzivatel) & "") = 1
     End Function
     ''' <summary>
     ''' Role dovoluje v pohybech (vydejkach, prehled prodeje 052) jen odberatele, jejichz je uzivatel

@@ -24,15 +24,7 @@ Public Class Produce
     End Function
 
     Private Shared Function Prikaz(ByVal SQL As String, ByVal ParamArray Hodnoty() As Object) As Object
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            For i As Integer = 0 To Hodnoty.Length - 1
-                cm.Parameters.AddWithValue("@p" & i, Hodnoty(i))
-            Next
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar(SQL, Database.Poradi("@p", Hodnoty))
     End Function
 
     ''' <summary>Karty produktu skupiny IDSkupina ve skladu IDSklad (po ID karty): stav, rezervace, FIFO cena.</summary>

@@ -41,24 +41,11 @@ Partial Public Class Polozka
     End Property
 
     Private Shared Function Sloupec(ByVal ID As Integer, ByVal Nazev As String) As Object
-        Dim cm As New SqlCommand("SELECT " & Nazev & " FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Nazev & " FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
     End Function
 
     Private Shared Sub ZapsatSloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Hodnota As Object)
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET " & Nazev & "=@H WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@H", Hodnota)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY_Polozky SET " & Nazev & "=@H WHERE ID=@ID", "@H", Hodnota, "@ID", ID)
     End Sub
 
 End Class

@@ -3,14 +3,8 @@ Partial Public Class Polozka
 
     ''' <summary>Doklad (DOKLADY), na ktery je polozka skladoveho dokladu vyfakturovana; -1 zadny.</summary>
     Public Shared Function IDDoklad(ByVal ID As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(ID_Doklad,-1) FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Object = cm.ExecuteScalar
-            Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT isnull(ID_Doklad,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
+        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
     End Function
 
     ''' <summary>
@@ -34,14 +28,8 @@ Partial Public Class Polozka
 
     ''' <summary>Polozka zpetneho listu, z niz polozka ID vznikla (DOKLADY_Polozky.ID_VratkaPolozka); -1 zadna.</summary>
     Public Shared Function IDVratkaPolozka(ByVal ID As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(ID_VratkaPolozka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Object = cm.ExecuteScalar
-            Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT isnull(ID_VratkaPolozka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
+        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
     End Function
 End Class
 End Namespace

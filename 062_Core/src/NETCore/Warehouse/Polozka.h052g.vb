@@ -23,24 +23,11 @@ Partial Public Class Polozka
     End Property
 
     Private Shared Function Hodnota_h052g(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand("SELECT isnull(" & Sloupec & ",-1) FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT isnull(" & Sloupec & ",-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
     End Function
 
     Private Shared Sub Zapsat_h052g(ByVal Sloupec As String, ByVal ID As Integer, ByVal Hodnota As Integer)
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET " & Sloupec & "=@H WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@H", Hodnota)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY_Polozky SET " & Sloupec & "=@H WHERE ID=@ID", "@H", Hodnota, "@ID", ID)
     End Sub
 
 End Class

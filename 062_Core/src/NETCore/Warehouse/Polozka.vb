@@ -33,15 +33,9 @@ Public Class Polozka
 
     ''' <summary>Skladovy doklad (DOKLADY_Prijemky) polozky; -1 zadny.</summary>
     Public Shared Function IDSkladovyDoklad(ByVal ID As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(ID_Prijemka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT isnull(ID_Prijemka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
     End Function
 End Class
 End Namespace

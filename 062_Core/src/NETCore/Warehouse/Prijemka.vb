@@ -38,13 +38,7 @@ Public Class Prijemka
     Public Shared Function CreateInternal(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDodavatel As Integer, ByVal Druh As Enums.DruhPrijmu, ByVal IDSklad As Integer, ByVal JeInterni As Boolean) As Integer
         Dim ID As Integer = Zalozit(Enums.DruhPohybu.Prijem, Session, IDDodavatel, IDDodavatel, Druh, -1, IDSklad, -1, Date.Today)
         If ID > 0 AndAlso JeInterni Then
-            Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET Je_Interni=1 WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE DOKLADY_Prijemky SET Je_Interni=1 WHERE ID=@ID", "@ID", ID)
         End If
         Return ID
     End Function
@@ -113,13 +107,7 @@ Public Class Prijemka
     End Function
 
     Private Shared Function Udaj(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM DOKLADY_Prijemky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM DOKLADY_Prijemky WHERE ID=@ID", "@ID", ID)
     End Function
 
     ''' <summary>Sklad prijemky.</summary>

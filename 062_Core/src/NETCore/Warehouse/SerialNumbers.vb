@@ -39,14 +39,7 @@ Public Class SerialNumbers
     End Function
 
     Private Shared Function Hodnota(ByVal SQL As String, ByVal IDPolozka As Integer, ByVal IDSkladKarta As Integer) As Object
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Polozka", IDPolozka)
-            cm.Parameters.AddWithValue("@Karta", IDSkladKarta)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar(SQL, "@Polozka", IDPolozka, "@Karta", IDSkladKarta)
     End Function
 End Class
 End Namespace

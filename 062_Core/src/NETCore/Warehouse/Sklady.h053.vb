@@ -10,13 +10,7 @@ Partial Public Class Sklady
     ''' <summary>Cislo skladu (PROVOZOVNY_CIS_Sklady.Number); "" kdyz sklad neni.</summary>
     Public Shared ReadOnly Property Number(ByVal ID As Integer) As String
         Get
-            Dim cm As New SqlCommand("SELECT Number FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Return Trim(cm.ExecuteScalar() & "")
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Trim(Database.Scalar("SELECT Number FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", "@ID", ID) & "")
         End Get
     End Property
 End Class

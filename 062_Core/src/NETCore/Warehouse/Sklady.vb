@@ -15,14 +15,8 @@ Public Class Sklady
     End Property
     ''' <summary>Stredisko skladu (PROVOZOVNY_CIS_Sklady.ID_Stredisko); -1, kdyz neni.</summary>
     Public Shared Function IDStredisko(ByVal IDSklad As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT ID_Stredisko FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDSklad)
-            Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
-            Return If(v > 0, v, -1)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Integer = CInt(Val(Database.Scalar("SELECT ID_Stredisko FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", "@ID", IDSklad) & ""))
+        Return If(v > 0, v, -1)
     End Function
 
 
@@ -38,25 +32,13 @@ Public Class Sklady
     End Property
     ''' <summary>True, kdyz je sklad hlavni (IsMainStock=1).</summary>
     Public Shared Function JeHlavni(ByVal ID As Integer) As Boolean
-        Dim cm As New SqlClient.SqlCommand("SELECT count(*) FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID AND isnull(IsMainStock,0)=1", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return CInt(cm.ExecuteScalar) > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT count(*) FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID AND isnull(IsMainStock,0)=1", "@ID", ID)) > 0
     End Function
 
     ''' <summary>Hlavni sklad podskladu (jeho ID_Parent); hlavni sklad vrati sam sebe.</summary>
     Public Shared Function IDHlavniSkladPodskladu(ByVal ID As Integer) As Integer
-        Dim cm As New SqlClient.SqlCommand("SELECT ID_Parent FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim Parent As Integer = CInt(Val(cm.ExecuteScalar & ""))
-            Return If(Parent > 0, Parent, ID)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim Parent As Integer = CInt(Val(Database.Scalar("SELECT ID_Parent FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", "@ID", ID) & ""))
+        Return If(Parent > 0, Parent, ID)
     End Function
 
     ''' <summary>Cislo skladu, jak ho jmenuje hlavni okno 020 (Number).</summary>

@@ -8,15 +8,7 @@ Namespace NETCore.Warehouse
 Partial Public Class Transfer
 
     Private Shared Function Prikaz(ByVal SQL As String, ParamArray Hodnoty() As Object) As Object
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            For i As Integer = 0 To Hodnoty.Length - 1
-                cm.Parameters.AddWithValue("@P" & i, If(Hodnoty(i), DBNull.Value))
-            Next
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar(SQL, Database.Poradi("@P", Hodnoty))
     End Function
 
     ''' <summary>Zalozi prevod ze skladu IDSkladZdroj na IDSkladCil; vraci jeho ID.</summary>

@@ -18,13 +18,7 @@ Partial Public Class UI
             For Each ID As Integer In ListOfWarehouse(JenHlavni)
                 If ID = IDSkladVynechat Then Continue For
                 Dim Nazev As Object = Nothing
-                Dim cm As New SqlClient.SqlCommand("SELECT isnull(Number,'') + ' ' + isnull(Name,'') FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Database.Connection)
-                Try
-                    cm.Parameters.AddWithValue("@ID", ID)
-                    Nazev = cm.ExecuteScalar
-                Finally
-                    Database.Close(cm)
-                End Try
+                Nazev = Database.Scalar("SELECT isnull(Number,'') + ' ' + isnull(Name,'') FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", "@ID", ID)
                 Dim i As Integer = Lst.Items.Add(New KeyValuePair(Of Integer, String)(ID, Nazev & ""))
                 If ID = IDVybrany Then Lst.SelectedIndex = i
             Next

@@ -52,13 +52,7 @@ Partial Public Class UI
 
     ''' <summary>Druh pohybu skladoveho dokladu (DOKLADY_Prijemky.ID_Typ): prijem, vydej nebo prevod.</summary>
     Public Shared Function StcokDocumentType(ByVal ID As Integer) As Enums.DruhPohybu
-        Dim cm As New SqlCommand("SELECT ID_Typ FROM DOKLADY_Prijemky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return CType(CInt(Val(cm.ExecuteScalar & "")), Enums.DruhPohybu)
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CType(CInt(Val(Database.Scalar("SELECT ID_Typ FROM DOKLADY_Prijemky WHERE ID=@ID", "@ID", ID) & "")), Enums.DruhPohybu)
     End Function
 
     ''' <summary>

@@ -9,14 +9,7 @@ Partial Public Class Vydejka
         Dim ID As Integer = Prijemka.Zalozit(If(Prevod, Enums.DruhPohybu.PrevodZeSkladu, Enums.DruhPohybu.Vydej), Session, IDOdberatel, IDPrijemce, -1, Druh, IDSklad, IDObjednavka, Datum)
         If ID > 0 Then
             IDDoklad(ID) = -1
-            Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET ID_Doprava=@Doprava WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Doprava", IDDoprava)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE DOKLADY_Prijemky SET ID_Doprava=@Doprava WHERE ID=@ID", "@Doprava", IDDoprava, "@ID", ID)
         End If
         Return ID
     End Function
@@ -27,14 +20,7 @@ Partial Public Class Vydejka
             Return Database.cSysnum(Hodnota("Kurz", ID) & "")
         End Get
         Set(ByVal value As Double)
-            Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET Kurz=@Kurz WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Kurz", value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE DOKLADY_Prijemky SET Kurz=@Kurz WHERE ID=@ID", "@Kurz", value, "@ID", ID)
         End Set
     End Property
 End Class

@@ -49,55 +49,24 @@ Public Class Vydejka
     ''' <summary>Interni vydejka (DOKLADY_Prijemky.Je_Interni = 1).</summary>
     Public Shared Property InterniVydejka(ByVal IDVydejka As Integer) As Boolean
         Get
-            Dim cm As New SqlCommand("SELECT isnull(Je_Interni,0) FROM DOKLADY_Prijemky WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", IDVydejka)
-                Return Val(cm.ExecuteScalar & "") = 1
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Val(Database.Scalar("SELECT isnull(Je_Interni,0) FROM DOKLADY_Prijemky WHERE ID=@ID", "@ID", IDVydejka) & "") = 1
         End Get
         Set(ByVal value As Boolean)
-            Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET Je_Interni=@Je WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Je", If(value, 1, 0))
-                cm.Parameters.AddWithValue("@ID", IDVydejka)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE DOKLADY_Prijemky SET Je_Interni=@Je WHERE ID=@ID", "@Je", If(value, 1, 0), "@ID", IDVydejka)
         End Set
     End Property
 
     ''' <summary>Číslo výdejky (DOKLADY_Prijemky.Cislo).</summary>
     Public Shared Function Cislo(ByVal ID As Integer) As String
-        Dim cm As New SqlClient.SqlCommand("SELECT Cislo FROM DOKLADY_Prijemky WHERE ID=@ID", Core.NETCore.Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            Core.NETCore.Database.Close(cm)
-        End Try
+        Return Trim(Core.NETCore.Database.Scalar("SELECT Cislo FROM DOKLADY_Prijemky WHERE ID=@ID", "@ID", ID) & "")
     End Function
 
     ''' <summary>Cizí měna výdejky (DOKLADY_Prijemky.ID_Mena_Cizi), 0 když žádná.</summary>
     Public Shared Function IDMenaCizi(ByVal ID As Integer) As Integer
-        Dim cm As New SqlClient.SqlCommand("SELECT isnull(ID_Mena_Cizi, 0) FROM DOKLADY_Prijemky WHERE ID=@ID", Core.NETCore.Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return CInt(Val(cm.ExecuteScalar & ""))
-        Finally
-            Core.NETCore.Database.Close(cm)
-        End Try
+        Return CInt(Val(Core.NETCore.Database.Scalar("SELECT isnull(ID_Mena_Cizi, 0) FROM DOKLADY_Prijemky WHERE ID=@ID", "@ID", ID) & ""))
     End Function
     Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM DOKLADY_Prijemky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM DOKLADY_Prijemky WHERE ID=@ID", "@ID", ID)
     End Function
 
     ''' <summary>Sklad vydejky (DOKLADY_Prijemky.ID_Sklad).</summary>
@@ -124,27 +93,13 @@ Public Class Vydejka
 
     ''' <summary>Vsechny polozky vydejky IDVydejka prevede na doklad IDDoklad a vydejku k nemu priradi.</summary>
     Public Shared Sub VydejkaDoDokladu(ByVal IDDoklad As Integer, ByVal IDVydejka As Integer)
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Doklad=@Doklad WHERE ID_Prijemka=@Vydejka", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Doklad", IDDoklad)
-            cm.Parameters.AddWithValue("@Vydejka", IDVydejka)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY_Polozky SET ID_Doklad=@Doklad WHERE ID_Prijemka=@Vydejka", "@Doklad", IDDoklad, "@Vydejka", IDVydejka)
         Vydejka.IDDoklad(IDVydejka) = IDDoklad
     End Sub
 
     ''' <summary>Polozku vydejky IDPolozka prevede na doklad IDDoklad.</summary>
     Public Shared Sub PolozkaDoDokladu(ByVal IDDoklad As Integer, ByVal IDPolozka As Integer)
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Doklad=@Doklad WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Doklad", IDDoklad)
-            cm.Parameters.AddWithValue("@ID", IDPolozka)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY_Polozky SET ID_Doklad=@Doklad WHERE ID=@ID", "@Doklad", IDDoklad, "@ID", IDPolozka)
     End Sub
 
 
@@ -194,15 +149,7 @@ Public Class Vydejka
             Return Val(Sloupec(ID, "Printed", 0)) = 1
         End Get
         Set(ByVal value As Boolean)
-            Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET Printed=@P, Printed_Date=CASE WHEN @P=1 THEN GetDate() ELSE Printed_Date END, Printed_IDUzivatel=CASE WHEN @P=1 THEN @U ELSE Printed_IDUzivatel END WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@P", If(value, 1, 0))
-                cm.Parameters.AddWithValue("@U", CurrentConnection.mdCurrent.User.ID)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE DOKLADY_Prijemky SET Printed=@P, Printed_Date=CASE WHEN @P=1 THEN GetDate() ELSE Printed_Date END, Printed_IDUzivatel=CASE WHEN @P=1 THEN @U ELSE Printed_IDUzivatel END WHERE ID=@ID", "@P", If(value, 1, 0), "@U", CurrentConnection.mdCurrent.User.ID, "@ID", ID)
         End Set
     End Property
 
@@ -213,14 +160,7 @@ Public Class Vydejka
     End Function
 
     Private Shared Sub ZapsatSloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Hodnota As Object)
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET " & Nazev & "=@H WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@H", Hodnota)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY_Prijemky SET " & Nazev & "=@H WHERE ID=@ID", "@H", Hodnota, "@ID", ID)
     End Sub
 
     ''' <summary>
@@ -229,15 +169,7 @@ Public Class Vydejka
     ''' kdyz storno zapsal.
     ''' </summary>
     Public Shared Function Storno(ByVal ID As Integer, ByVal Duvod As String, ByVal VratitNaSklad As Boolean) As Boolean
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET Je_Storno=1, Je_Storno_Datum=getdate(), Je_Storno_Uzivatel=@U, Je_Storno_Duvod=@Duvod WHERE ID=@ID AND isnull(Je_Storno,0)=0", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@U", CurrentConnection.mdCurrent.User.ID)
-            cm.Parameters.AddWithValue("@Duvod", Duvod & "")
-            cm.Parameters.AddWithValue("@ID", ID)
-            If cm.ExecuteNonQuery() < 1 Then Return False
-        Finally
-            Database.Close(cm)
-        End Try
+        If Database.Execute("UPDATE DOKLADY_Prijemky SET Je_Storno=1, Je_Storno_Datum=getdate(), Je_Storno_Uzivatel=@U, Je_Storno_Duvod=@Duvod WHERE ID=@ID AND isnull(Je_Storno,0)=0", "@U", CurrentConnection.mdCurrent.User.ID, "@Duvod", Duvod & "", "@ID", ID) < 1 Then Return False
         If VratitNaSklad Then
             Dim cv As New SqlCommand("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@ID AND P.ID_SkladKarta=SKLAD_Karty.ID),0) " &
                                      "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID)", Database.Connection)
@@ -258,13 +190,7 @@ Public Class Vydejka
 
     ''' <summary>Castka vydejky v jeji mene: soucet polozek po sleve (DOKLADY_Polozky.Cena_Celkem_PoSleve).</summary>
     Public Shared Function CastkaCizi(ByVal ID As Integer) As Double
-        Dim cm As New SqlCommand("SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return Database.cSysnum(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.cSysnum(Database.Scalar("SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", "@ID", ID) & "")
     End Function
 
     ''' <summary>Vydejka je v cizi mene (ID_Mena_Cizi jina nez hlavni obchodni mena).</summary>

@@ -7,24 +7,11 @@ Namespace NETCore.ZpetneListy
 ''' </summary>
 Public Class Polozka
     Friend Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM VRACENKY_Polozky WITH (NOLOCK) WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM VRACENKY_Polozky WITH (NOLOCK) WHERE ID=@ID", "@ID", ID)
     End Function
 
     Friend Shared Sub Nastav(ByVal Sloupec As String, ByVal ID As Integer, ByVal Value As Object)
-        Dim cm As New SqlCommand("UPDATE VRACENKY_Polozky SET " & Sloupec & "=@Value WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Value", If(Value, DBNull.Value))
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE VRACENKY_Polozky SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
     End Sub
 
     Private Shared Function Cislo(ByVal Sloupec As String, ByVal ID As Integer) As Integer
@@ -85,15 +72,9 @@ Public Class Polozka
 
     ''' <summary>Datum skladoveho dokladu, jimz byla vracena polozka puvodne vydana; DBNull, kdyz neni.</summary>
     Public Shared Function DatumPuvodniVydejky(ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand("SELECT P.Datum FROM VRACENKY_Polozky V JOIN DOKLADY_Polozky DP ON DP.ID=V.ID_Doklad_Polozka JOIN DOKLADY_Prijemky P ON P.ID=DP.ID_Prijemka WHERE V.ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing Then Return DBNull.Value
-            Return v
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT P.Datum FROM VRACENKY_Polozky V JOIN DOKLADY_Polozky DP ON DP.ID=V.ID_Doklad_Polozka JOIN DOKLADY_Prijemky P ON P.ID=DP.ID_Prijemka WHERE V.ID=@ID", "@ID", ID)
+        If v Is Nothing Then Return DBNull.Value
+        Return v
     End Function
 
     ''' <summary>Zbozi polozky fyzicky doslo: datum prijeti zbozi je ted.</summary>

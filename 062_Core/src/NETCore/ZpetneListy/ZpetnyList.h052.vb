@@ -5,17 +5,7 @@ Partial Public Class ZpetnyList
 
     ''' <summary>Zalozi zpetny list (VRACENKY) odberatele IDPartner s prijemcem IDPrijemce na stredisku relace; vraci jeho ID.</summary>
     Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDPartner As Integer, ByVal IDPrijemce As Integer, ByVal Poznamka As String) As Integer
-        Dim cm As New SqlCommand("INSERT INTO VRACENKY (Datum, ID_Uzivatel, ID_Stredisko, ID_Kontakt, ID_Prijemce, Poznamka) VALUES (getdate(), @Uzivatel, @Stredisko, @Partner, @Prijemce, @Poznamka); SELECT SCOPE_IDENTITY()", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Uzivatel", CurrentConnection.mdCurrent.User.ID)
-            cm.Parameters.AddWithValue("@Stredisko", Session.IDStredisko)
-            cm.Parameters.AddWithValue("@Partner", IDPartner)
-            cm.Parameters.AddWithValue("@Prijemce", IDPrijemce)
-            cm.Parameters.AddWithValue("@Poznamka", Poznamka & "")
-            Return CInt(Val(cm.ExecuteScalar & ""))
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Val(Database.Scalar("INSERT INTO VRACENKY (Datum, ID_Uzivatel, ID_Stredisko, ID_Kontakt, ID_Prijemce, Poznamka) VALUES (getdate(), @Uzivatel, @Stredisko, @Partner, @Prijemce, @Poznamka); SELECT SCOPE_IDENTITY()", "@Uzivatel", CurrentConnection.mdCurrent.User.ID, "@Stredisko", Session.IDStredisko, "@Partner", IDPartner, "@Prijemce", IDPrijemce, "@Poznamka", Poznamka & "") & ""))
     End Function
 
     ''' <summary>
@@ -49,13 +39,7 @@ Partial Public Class ZpetnyList
     End Function
 
     Private Shared Function Sloupec_h052g(ByVal Sloupec As String, ByVal ID As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(" & Sloupec & ",-1) FROM VRACENKY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return CInt(Val(cm.ExecuteScalar & ""))
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Val(Database.Scalar("SELECT isnull(" & Sloupec & ",-1) FROM VRACENKY WHERE ID=@ID", "@ID", ID) & ""))
     End Function
 End Class
 End Namespace

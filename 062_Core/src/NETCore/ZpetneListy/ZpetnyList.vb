@@ -52,13 +52,7 @@ Public Class ZpetnyList
     End Function
 
     Private Shared Function Pocet(ByVal Where As String, ByVal ID As Integer) As Integer
-        Dim cm As New SqlClient.SqlCommand("SELECT count(*) FROM VRACENKY_Polozky WHERE ID_Vracenka=@ID AND " & Where, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return CInt(cm.ExecuteScalar)
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT count(*) FROM VRACENKY_Polozky WHERE ID_Vracenka=@ID AND " & Where, "@ID", ID))
     End Function
 
     ''' <summary>Zpetny list ma polozky k vraceni na sklad (reseni dobropis), ktere jeste nemaji vydejku.</summary>
@@ -73,13 +67,7 @@ Public Class ZpetnyList
 
     ''' <summary>Poznamka k vraceni produktu (SKLAD_Produkty.Info_VraceniZbozi).</summary>
     Public Shared Function InfoVraceni(ByVal IDProdukt As Integer) As String
-        Dim cm As New SqlClient.SqlCommand("SELECT Info_VraceniZbozi FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDProdukt)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Trim(Database.Scalar("SELECT Info_VraceniZbozi FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDProdukt) & "")
     End Function
 
     ''' <summary>
@@ -92,13 +80,7 @@ Public Class ZpetnyList
             Return False
         End If
         If Not Database.DeleteRecord("VRACENKY", ID, True) Then Return False
-        Dim cm As New SqlClient.SqlCommand("DELETE FROM VRACENKY_Polozky WHERE ID_Vracenka=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM VRACENKY_Polozky WHERE ID_Vracenka=@ID", "@ID", ID)
         Return True
     End Function
 End Class

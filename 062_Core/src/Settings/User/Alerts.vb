@@ -37,14 +37,7 @@ Public Class Alerts
 
     Private Shared Function ReadFlag(ByVal SetID As Integer, ByVal IDUzivatel As Integer) As Boolean
         Core.[Shared].Service.VerifySetID(SetID, IDUzivatel, "1")
-        Dim cm As New SqlCommand("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@ID", SetID)
-        cm.Parameters.AddWithValue("@User", IDUzivatel)
-        Try
-            Return Val(cm.ExecuteScalar & "") = 1
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
+        Return Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", "@ID", SetID, "@User", IDUzivatel) & "") = 1
     End Function
 End Class
 End Namespace

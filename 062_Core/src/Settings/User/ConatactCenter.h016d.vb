@@ -76,27 +76,12 @@ Partial Public Class ConatactCenter
 
         Private Shared Function Cist(ByVal SetID As Integer, ByVal IDUser As Integer) As String
             Core.[Shared].Service.VerifySetID(SetID, IDUser, "1")
-            Dim cm As New SqlCommand("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", NETCore.Database.Connection)
-            cm.Parameters.AddWithValue("@ID", SetID)
-            cm.Parameters.AddWithValue("@User", IDUser)
-            Try
-                Return cm.ExecuteScalar & ""
-            Finally
-                NETCore.Database.Close(cm)
-            End Try
+            Return NETCore.Database.Scalar("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", "@ID", SetID, "@User", IDUser) & ""
         End Function
 
         Private Shared Sub Zapsat(ByVal SetID As Integer, ByVal IDUser As Integer, ByVal Value As String)
             Core.[Shared].Service.VerifySetID(SetID, IDUser, "1")
-            Dim cm As New SqlCommand("UPDATE GLOBAL_Setting_User SET SET_VALUE=@Value WHERE SET_ID=@ID AND SET_IDUser=@User", NETCore.Database.Connection)
-            cm.Parameters.AddWithValue("@Value", Value)
-            cm.Parameters.AddWithValue("@ID", SetID)
-            cm.Parameters.AddWithValue("@User", IDUser)
-            Try
-                cm.ExecuteNonQuery()
-            Finally
-                NETCore.Database.Close(cm)
-            End Try
+            NETCore.Database.Execute("UPDATE GLOBAL_Setting_User SET SET_VALUE=@Value WHERE SET_ID=@ID AND SET_IDUser=@User", "@Value", Value, "@ID", SetID, "@User", IDUser)
         End Sub
     End Class
 

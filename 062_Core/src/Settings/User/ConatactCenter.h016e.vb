@@ -20,14 +20,7 @@ Partial Public Class ConatactCenter
     Public Shared Function ReplacementLevels(ByVal IDUzivatel As Integer) As Integer
         Dim SetID As Integer = SupplierDialogLayoutConfiguration.SET_Prvni + 29
         Core.[Shared].Service.VerifySetID(SetID, IDUzivatel, "1")
-        Dim cm As New SqlCommand("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@ID", SetID)
-        cm.Parameters.AddWithValue("@User", IDUzivatel)
-        Try
-            Return CInt(Val(cm.ExecuteScalar & ""))
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
+        Return CInt(Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", "@ID", SetID, "@User", IDUzivatel) & ""))
     End Function
 End Class
 End Namespace

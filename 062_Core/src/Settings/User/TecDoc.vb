@@ -48,14 +48,7 @@ Public Class TecDoc
 
     Private Shared Function Read(ByVal SetID As Integer, ByVal IDUzivatel As Integer, ByVal DefaultValue As String) As String
         Core.[Shared].Service.VerifySetID(SetID, IDUzivatel, DefaultValue)
-        Dim cm As New SqlCommand("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@ID", SetID)
-        cm.Parameters.AddWithValue("@User", IDUzivatel)
-        Try
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
+        Return Trim(NETCore.Database.Scalar("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", "@ID", SetID, "@User", IDUzivatel) & "")
     End Function
 End Class
 End Namespace

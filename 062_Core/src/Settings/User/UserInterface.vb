@@ -10,14 +10,7 @@ Public Class UserInterface
 
     Friend Shared Function Hodnota(ByVal SetID As Integer, ByVal IDUzivatel As Integer) As Boolean
         Core.[Shared].Service.VerifySetID(SetID, IDUzivatel, "0")
-        Dim cm As New SqlCommand("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@ID", SetID)
-        cm.Parameters.AddWithValue("@User", IDUzivatel)
-        Try
-            Return Val(cm.ExecuteScalar & "") = 1
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
+        Return Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", "@ID", SetID, "@User", IDUzivatel) & "") = 1
     End Function
 
     ''' <summary>Po uhrade faktury v hotovosti otevrit okno odectu hotovosti (vraceni).</summary>
@@ -42,15 +35,7 @@ Public Class UserInterface
     ''' <summary>Zapise osobni nastaveni uzivatele (1 = ano, 0 = ne).</summary>
     Friend Shared Sub Zapsat(ByVal SetID As Integer, ByVal IDUzivatel As Integer, ByVal Value As Boolean)
         Core.[Shared].Service.VerifySetID(SetID, IDUzivatel, "0")
-        Dim cm As New SqlCommand("UPDATE GLOBAL_Setting_User SET SET_VALUE=@Value WHERE SET_ID=@ID AND SET_IDUser=@User", NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@Value", If(Value, "1", "0"))
-        cm.Parameters.AddWithValue("@ID", SetID)
-        cm.Parameters.AddWithValue("@User", IDUzivatel)
-        Try
-            cm.ExecuteNonQuery()
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
+        NETCore.Database.Execute("UPDATE GLOBAL_Setting_User SET SET_VALUE=@Value WHERE SET_ID=@ID AND SET_IDUser=@User", "@Value", If(Value, "1", "0"), "@ID", SetID, "@User", IDUzivatel)
     End Sub
 
     ''' <summary>Hlavni okno (020 MainForm) ukazuje panel oblibenych polozek.</summary>

@@ -9,14 +9,7 @@ Public Class WelcomePage
     ''' <summary>Otevirat formulare uvnitr hlavniho okna (jinak jako samostatna okna).</summary>
     Public Shared Function OtevritFormularUvnitrHlavnihoOkna(ByVal IDUzivatel As Integer) As Boolean
         Core.[Shared].Service.VerifySetID(SET_OtevritFormularUvnitrHlavnihoOkna, IDUzivatel, "0")
-        Dim cm As New SqlCommand("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@ID", SET_OtevritFormularUvnitrHlavnihoOkna)
-        cm.Parameters.AddWithValue("@User", IDUzivatel)
-        Try
-            Return Val(cm.ExecuteScalar & "") = 1
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
+        Return Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM GLOBAL_Setting_User WHERE SET_ID=@ID AND SET_IDUser=@User", "@ID", SET_OtevritFormularUvnitrHlavnihoOkna, "@User", IDUzivatel) & "") = 1
     End Function
 
     Friend Const ID_Zobrazit_PotrebaObjednani As Integer = 30000043

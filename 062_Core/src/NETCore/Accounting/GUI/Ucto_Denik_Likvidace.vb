@@ -16,12 +16,8 @@ Public Class Ucto_Denik_Likvidace
     End Function
 
     Public Sub Nacist(ByVal ID As Integer, ByVal Typ As Enums.TypVazbyDeniku)
-        Dim t As New DataTable
+        Dim t As DataTable = NETCore.Database.Tabulka(If(Typ = Enums.TypVazbyDeniku.Prijemka, Dotaz().Replace("ID_Doklad=@ID", "ID_Prijemka=@ID"), Dotaz()), "@ID", ID)
         ' Zapisy prijemky nesou jeji ID v UCTO_Denik.ID_Prijemka.
-        Dim a As New SqlDataAdapter(If(Typ = Enums.TypVazbyDeniku.Prijemka, Dotaz().Replace("ID_Doklad=@ID", "ID_Prijemka=@ID"), Dotaz()), NETCore.Database.Connection)
-        a.SelectCommand.Parameters.AddWithValue("@ID", ID)
-        a.Fill(t)
-        NETCore.Database.Close(a)
         Grd.DataSource = t
     End Sub
 End Class

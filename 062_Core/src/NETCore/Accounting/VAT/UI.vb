@@ -43,13 +43,7 @@ Public Class UI
     End Property
 
     Private Shared Function Sazba(ByVal Typ As Integer) As Double
-        Dim cmd As New SqlCommand("SELECT TOP 1 Hodnota FROM GLOBAL_DPH_Sazby WHERE IDKey=@Typ ORDER BY ID DESC", Core.NETCore.Database.Connection)
-        Try
-            cmd.Parameters.AddWithValue("@Typ", Typ)
-            Return Val(cmd.ExecuteScalar & "")
-        Finally
-            Core.NETCore.Database.Close(cmd)
-        End Try
+        Return Val(Core.NETCore.Database.Scalar("SELECT TOP 1 Hodnota FROM GLOBAL_DPH_Sazby WHERE IDKey=@Typ ORDER BY ID DESC", "@Typ", Typ) & "")
     End Function
 
     ''' <summary>Sazby DPH (hodnota i text procento sazby), vybrana sazba Sazba.</summary>
@@ -83,13 +77,7 @@ Public Class UI
     End Sub
 
     Private Shared Function Nacist(ByVal SQL As String) As DataTable
-        Dim t As New DataTable
-        Dim a As New SqlDataAdapter(SQL, Database.Connection)
-        Try
-            a.Fill(t)
-        Finally
-            Database.Close(a)
-        End Try
+        Dim t As DataTable = Database.Tabulka(SQL)
         Return t
     End Function
 

@@ -23,15 +23,7 @@ Public Class VATAccounting
     End Sub
 
     Private Shared Sub Prikaz(ByVal SQL As String, ParamArray Hodnoty As Object())
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            For i As Integer = 0 To Hodnoty.Length - 1
-                cm.Parameters.AddWithValue("@P" & i, Hodnoty(i))
-            Next
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute(SQL, Database.Poradi("@P", Hodnoty))
     End Sub
 End Class
 End Namespace

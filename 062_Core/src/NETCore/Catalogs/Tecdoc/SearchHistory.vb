@@ -38,20 +38,7 @@ Public Class SearchHistory
     End Sub
 
     Private Shared Sub Add(ByVal IDUser As Integer, ByVal SearchType As Integer, ByVal Number As String, ByVal CarTypeID As Integer, ByVal ManuID As Integer, ByVal ModelID As Integer, ByVal EngineID As Integer, ByVal Description As String)
-        Dim Cmd As New SqlCommand("INSERT INTO TECDOC_SearchHistory (ID_User, SearchType, Number, CarTypeID, CarManuID, CarModelID, CarEngineID, Description, Datum) VALUES (@User, @Type, @Number, @CarType, @Manu, @Model, @Engine, @Description, getdate())", NETCore.Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@User", IDUser)
-            Cmd.Parameters.AddWithValue("@Type", SearchType)
-            Cmd.Parameters.AddWithValue("@Number", Number & "")
-            Cmd.Parameters.AddWithValue("@CarType", CarTypeID)
-            Cmd.Parameters.AddWithValue("@Manu", ManuID)
-            Cmd.Parameters.AddWithValue("@Model", ModelID)
-            Cmd.Parameters.AddWithValue("@Engine", EngineID)
-            Cmd.Parameters.AddWithValue("@Description", Description & "")
-            Cmd.ExecuteNonQuery()
-        Finally
-            NETCore.Database.Close(Cmd)
-        End Try
+        NETCore.Database.Execute("INSERT INTO TECDOC_SearchHistory (ID_User, SearchType, Number, CarTypeID, CarManuID, CarModelID, CarEngineID, Description, Datum) VALUES (@User, @Type, @Number, @CarType, @Manu, @Model, @Engine, @Description, getdate())", "@User", IDUser, "@Type", SearchType, "@Number", Number & "", "@CarType", CarTypeID, "@Manu", ManuID, "@Model", ModelID, "@Engine", EngineID, "@Description", Description & "")
     End Sub
 
     ''' <summary>Zaznam historie podle ID; neexistujici da Nothing.</summary>

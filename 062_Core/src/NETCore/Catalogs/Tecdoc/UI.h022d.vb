@@ -21,14 +21,7 @@ Partial Public Class UI
 
     Private Shared Function VybratZnacku(ByVal Text As String, ByVal Metoda As Global.Core.Enums.MetodaHledani, ByVal IDBrand As Integer) As TecDocBrand
         Dim Vzor As String = If(Metoda = Global.Core.Enums.MetodaHledani.Presne, Text, If(Metoda = Global.Core.Enums.MetodaHledani.Zacina, Text & "%", "%" & Text & "%"))
-        Dim dt As New DataTable
-        Dim da As New SqlDataAdapter("SELECT TecDoc_ID AS ID, Name FROM TECDOC_Brands WHERE Name LIKE @Vzor ORDER BY Name", NETCore.Database.Connection)
-        Try
-            da.SelectCommand.Parameters.AddWithValue("@Vzor", Vzor)
-            da.Fill(dt)
-        Finally
-            NETCore.Database.Close(da)
-        End Try
+        Dim dt As DataTable = NETCore.Database.Tabulka("SELECT TecDoc_ID AS ID, Name FROM TECDOC_Brands WHERE Name LIKE @Vzor ORDER BY Name", "@Vzor", Vzor)
         Dim f As New Form With {.Text = "TecDoc", .StartPosition = FormStartPosition.CenterParent, .ClientSize = New Drawing.Size(360, 360)}
         Dim Grd As New Infragistics.Win.UltraWinGrid.UltraGrid With {.Dock = DockStyle.Fill, .DataSource = dt}
         Dim ok As New Button With {.Name = "BtnOK", .Text = "OK", .DialogResult = DialogResult.OK, .Dock = DockStyle.Bottom}

@@ -5,24 +5,11 @@ Namespace NETCore.Ceny.Nakupni
 Partial Public Class Skupinove
 
     Private Shared Function Sloupec(ByVal IDSkupina As Integer, ByVal Nazev As String) As Double
-        Dim cm As New SqlCommand("SELECT " & Nazev & " FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDSkupina)
-            Return Database.cSysnum(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.cSysnum(Database.Scalar("SELECT " & Nazev & " FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDSkupina) & "")
     End Function
 
     Private Shared Sub ZapsatSloupec(ByVal IDSkupina As Integer, ByVal Nazev As String, ByVal Value As Double)
-        Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET " & Nazev & "=@C WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@C", Value)
-            cm.Parameters.AddWithValue("@ID", IDSkupina)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE SKLAD_Produkty SET " & Nazev & "=@C WHERE ID=@ID", "@C", Value, "@ID", IDSkupina)
     End Sub
 
     ''' <summary>Referencni (nakupni) cena 1 skupiny.</summary>

@@ -118,13 +118,7 @@ Public Class Skupinove
     Public Shared Function GetRCPrice(ByVal IDProdukt As Integer, ByVal IDSklad As Integer, ByVal IDRule As Integer, ByVal PodlePravidla As Boolean, Optional ByVal Level As Core.[Shared].NETCore.Ceny.Enums.RefferencePriceLevel = Core.[Shared].NETCore.Ceny.Enums.RefferencePriceLevel.SystemDefault) As Double
         Dim Cena As Double = GetRCPrice(IDProdukt, IDSklad, Level)
         If Not PodlePravidla OrElse IDRule < 1 Then Return Cena
-        Dim cm As New SqlCommand("SELECT RulePercent FROM SKLAD_Produkty_Cena_RCRules WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDRule)
-            Return Cena * (1 + Database.cSysnum(cm.ExecuteScalar & "") / 100)
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Cena * (1 + Database.cSysnum(Database.Scalar("SELECT RulePercent FROM SKLAD_Produkty_Cena_RCRules WHERE ID=@ID", "@ID", IDRule) & "") / 100)
     End Function
 End Class
 End Namespace

@@ -11,15 +11,7 @@ Partial Public Class Produktove
 
     ''' <summary>Sloupec radku ceny produktu v hladine a oblasti (-1 zakladni); bez radku 0.</summary>
     Private Shared Function Hodnota(ByVal IDProdukt As Integer, ByVal IDHladina As Integer, ByVal IDArea As Integer, ByVal Sloupec As String) As Double
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=@P AND ID_Hladina=@H AND isnull(ID_Area,-1)=@A", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@P", IDProdukt)
-            cm.Parameters.AddWithValue("@H", IDHladina)
-            cm.Parameters.AddWithValue("@A", IDArea)
-            Return Database.cSysnum(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.cSysnum(Database.Scalar("SELECT " & Sloupec & " FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=@P AND ID_Hladina=@H AND isnull(ID_Area,-1)=@A", "@P", IDProdukt, "@H", IDHladina, "@A", IDArea) & "")
     End Function
 
     ''' <summary>Zapise sloupec radku ceny produktu (radek chybi: zalozi ho), s datem, uzivatelem a rucni zmenou.</summary>
@@ -72,23 +64,10 @@ Partial Public Class Produktove
     ''' <summary>Zamek marze pultove ceny produktu (SKLAD_Produkty.ZamekMOC = 1).</summary>
     Public Shared Property ZamekMOCMarze(ByVal IDProdukt As Integer) As Boolean
         Get
-            Dim cm As New SqlCommand("SELECT isnull(ZamekMOC,0) FROM SKLAD_Produkty WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", IDProdukt)
-                Return Val(cm.ExecuteScalar & "") = 1
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Val(Database.Scalar("SELECT isnull(ZamekMOC,0) FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDProdukt) & "") = 1
         End Get
         Set(value As Boolean)
-            Dim cm As New SqlCommand("UPDATE SKLAD_Produkty SET ZamekMOC=@Z WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Z", If(value, 1, 0))
-                cm.Parameters.AddWithValue("@ID", IDProdukt)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE SKLAD_Produkty SET ZamekMOC=@Z WHERE ID=@ID", "@Z", If(value, 1, 0), "@ID", IDProdukt)
         End Set
     End Property
 

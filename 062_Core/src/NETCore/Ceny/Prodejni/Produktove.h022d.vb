@@ -11,16 +11,7 @@ Partial Public Class Produktove
     ''' <summary>Sloupec ceny v hladine, oblasti a mene IDMena (hlavni mena: SKLAD_Produkty_Ceny); bez radku 0.</summary>
     Private Shared Function HodnotaMena(ByVal IDProdukt As Integer, ByVal IDHladina As Integer, ByVal IDArea As Integer, ByVal IDMena As Integer, ByVal Sloupec As String) As Double
         If Not CiziMena(IDMena) Then Return Hodnota(IDProdukt, IDHladina, IDArea, Sloupec)
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SKLAD_Produkty_Ceny_Cizi WHERE ID_Produkt=@P AND ID_Hladina=@H AND isnull(ID_Area,-1)=@A AND ID_Mena=@M", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@P", IDProdukt)
-            cm.Parameters.AddWithValue("@H", IDHladina)
-            cm.Parameters.AddWithValue("@A", IDArea)
-            cm.Parameters.AddWithValue("@M", IDMena)
-            Return Database.cSysnum(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.cSysnum(Database.Scalar("SELECT " & Sloupec & " FROM SKLAD_Produkty_Ceny_Cizi WHERE ID_Produkt=@P AND ID_Hladina=@H AND isnull(ID_Area,-1)=@A AND ID_Mena=@M", "@P", IDProdukt, "@H", IDHladina, "@A", IDArea, "@M", IDMena) & "")
     End Function
 
     Private Shared Sub ZapsatMena(ByVal IDProdukt As Integer, ByVal IDHladina As Integer, ByVal IDArea As Integer, ByVal IDMena As Integer, ByVal Sloupec As String, ByVal Value As Double)
@@ -86,15 +77,7 @@ Partial Public Class Produktove
     Public Shared Function GetMarginForNew(ByVal IDSkupina As Integer, ByVal IDPodskupina As Integer, ByVal IDSortiment As Integer) As Double
         Dim Marze = Function(Typ As String, Parametr As String) "(SELECT max(Marze_Procenta) FROM SYSTEM_Kontakty_Ceny_Marze WHERE isnull(ID_Kontakt,-1)=-1 AND ID_Skupina_Typ=" & Typ &
                                                                 " AND ID_Skupina=" & Parametr & " AND isnull(ID_Area,-1)=-1)"
-        Dim cm As New SqlCommand("SELECT coalesce(" & Marze("3", "@Sor") & ", " & Marze("2", "@Pod") & ", " & Marze("1", "@Sk") & ", " & Marze("-1", "-1") & ", 0)", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Sor", IDSortiment)
-            cm.Parameters.AddWithValue("@Pod", IDPodskupina)
-            cm.Parameters.AddWithValue("@Sk", IDSkupina)
-            Return Database.cSysnum(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.cSysnum(Database.Scalar("SELECT coalesce(" & Marze("3", "@Sor") & ", " & Marze("2", "@Pod") & ", " & Marze("1", "@Sk") & ", " & Marze("-1", "-1") & ", 0)", "@Sor", IDSortiment, "@Pod", IDPodskupina, "@Sk", IDSkupina) & "")
     End Function
 
     ''' <summary>

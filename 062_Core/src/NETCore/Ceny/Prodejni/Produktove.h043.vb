@@ -42,26 +42,12 @@ Partial Public Class Produktove
     ''' </summary>
     Public Shared Sub ClearLevelPrices(ByVal IDDodavatel As Integer, ByVal Level As UrovenSkladu, ByVal IDSkupina As Integer, ByVal IDArea As Integer, ByVal PrepsatZamcene As Boolean)
         For Each IDProdukt In ProduktyRozsahu(IDDodavatel, Level, IDSkupina, PrepsatZamcene)
-            Dim cm As New SqlCommand("DELETE SKLAD_Produkty_Ceny WHERE ID_Produkt=@P AND ID_Hladina<>0 AND isnull(ID_Area,-1)=@A", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@P", IDProdukt)
-                cm.Parameters.AddWithValue("@A", IDArea)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("DELETE SKLAD_Produkty_Ceny WHERE ID_Produkt=@P AND ID_Hladina<>0 AND isnull(ID_Area,-1)=@A", "@P", IDProdukt, "@A", IDArea)
         Next
     End Sub
 
     Private Shared Function MaPultovouCenu(ByVal IDProdukt As Integer, ByVal IDArea As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT count(*) FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=@P AND ID_Hladina=0 AND isnull(ID_Area,-1)=@A AND Cena_Prodejni>0", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@P", IDProdukt)
-            cm.Parameters.AddWithValue("@A", IDArea)
-            Return CInt(cm.ExecuteScalar) > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT count(*) FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=@P AND ID_Hladina=0 AND isnull(ID_Area,-1)=@A AND Cena_Prodejni>0", "@P", IDProdukt, "@A", IDArea)) > 0
     End Function
 
     ''' <summary>

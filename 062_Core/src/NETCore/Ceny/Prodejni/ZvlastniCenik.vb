@@ -10,23 +10,10 @@ Public Class ZvlastniCenik
     ''' </summary>
     Public Shared Property CheckMinimumProfit(ByVal ID As Integer) As Boolean
         Get
-            Dim cm As New SqlCommand("SELECT isnull(VypnoutMinMarzi,0) FROM SYSTEM_Kontakty_Indivceny WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Return Val(cm.ExecuteScalar & "") <> 1
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Val(Database.Scalar("SELECT isnull(VypnoutMinMarzi,0) FROM SYSTEM_Kontakty_Indivceny WHERE ID=@ID", "@ID", ID) & "") <> 1
         End Get
         Set(ByVal value As Boolean)
-            Dim cm As New SqlCommand("UPDATE SYSTEM_Kontakty_Indivceny SET VypnoutMinMarzi=@V WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@V", If(value, 0, 1))
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE SYSTEM_Kontakty_Indivceny SET VypnoutMinMarzi=@V WHERE ID=@ID", "@V", If(value, 0, 1), "@ID", ID)
         End Set
     End Property
 

@@ -6,13 +6,7 @@ Public Class Zakaznika
 
     ''' <summary>Odstrani slevu ID.</summary>
     Public Shared Sub Delete(ByVal ID As Integer)
-        Dim cm As New SqlCommand("DELETE FROM SYSTEM_Kontakty_Slevy WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM SYSTEM_Kontakty_Slevy WHERE ID=@ID", "@ID", ID)
     End Sub
 
 End Class

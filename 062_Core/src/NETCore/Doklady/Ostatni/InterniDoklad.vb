@@ -9,19 +9,7 @@ Public Class InterniDoklad
     ''' uzivatelem, strediskem relace, cislem z rady internich dokladu, v hlavni mene; vraci jeho ID.
     ''' </summary>
     Public Shared Function Create(ByVal IDTyp As Integer, ByVal Poznamka As String) As Integer
-        Dim Cmd As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_TypIntDokladu, Datum, Poznamka, ID_Uzivatel, ID_Stredisko, Cislo_Dokladu, ID_Mena, ID_Mena_Cizi, Kurz, Je_Zahranicni) VALUES (8, @IDTyp, @Datum, @Poznamka, @IDUzivatel, @IDStredisko, @Cislo, @IDMena, @IDMena, 1, 0); SELECT SCOPE_IDENTITY()", Database.Connection)
-        Try
-            Cmd.Parameters.AddWithValue("@IDTyp", If(IDTyp > 0, CObj(IDTyp), DBNull.Value))
-            Cmd.Parameters.AddWithValue("@Datum", Now.Date)
-            Cmd.Parameters.AddWithValue("@Poznamka", Poznamka)
-            Cmd.Parameters.AddWithValue("@IDUzivatel", CurrentConnection.mdCurrent.User.ID)
-            Cmd.Parameters.AddWithValue("@IDStredisko", CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko)
-            Cmd.Parameters.AddWithValue("@IDMena", Global.Core.NETCore.WorldRegions.Currency.Currency.ID)
-            Cmd.Parameters.AddWithValue("@Cislo", DocumentSeries.Series.GetFinalSeries(CurrentConnection.mdCurrent.GetCurrentSessionInfo, DocumentSeries.Enums.DocumentType.InterniDoklad).Number)
-            Return CInt(Val(Cmd.ExecuteScalar & ""))
-        Finally
-            Database.Close(Cmd)
-        End Try
+        Return CInt(Val(Database.Scalar("INSERT INTO DOKLADY (ID_TypDokladu, ID_TypIntDokladu, Datum, Poznamka, ID_Uzivatel, ID_Stredisko, Cislo_Dokladu, ID_Mena, ID_Mena_Cizi, Kurz, Je_Zahranicni) VALUES (8, @IDTyp, @Datum, @Poznamka, @IDUzivatel, @IDStredisko, @Cislo, @IDMena, @IDMena, 1, 0); SELECT SCOPE_IDENTITY()", "@IDTyp", If(IDTyp > 0, CObj(IDTyp), DBNull.Value), "@Datum", Now.Date, "@Poznamka", Poznamka, "@IDUzivatel", CurrentConnection.mdCurrent.User.ID, "@IDStredisko", CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko, "@IDMena", Global.Core.NETCore.WorldRegions.Currency.Currency.ID, "@Cislo", DocumentSeries.Series.GetFinalSeries(CurrentConnection.mdCurrent.GetCurrentSessionInfo, DocumentSeries.Enums.DocumentType.InterniDoklad).Number) & ""))
     End Function
 
     Private Shared iInterface As IxlezaInterface_InterniDoklady = Nothing

@@ -29,14 +29,7 @@ Public Class Smlouva
     ''' <summary>Zustatek smlouvy (SMLOUVY.Castka): doklady smlouvy bez jejich uhrad.</summary>
     Public Shared WriteOnly Property Castka(ByVal ID As Integer) As Integer
         Set(ByVal value As Integer)
-            Dim cm As New SqlCommand("UPDATE SMLOUVY SET Castka=@Castka WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Castka", value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE SMLOUVY SET Castka=@Castka WHERE ID=@ID", "@Castka", value, "@ID", ID)
         End Set
     End Property
 
@@ -59,14 +52,8 @@ Public Class Smlouva
     End Function
 
     Private Shared Function Cislo(ByVal Sql As String, ByVal ID As Integer) As Integer
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim r As Object = cm.ExecuteScalar
-            Return If(r Is Nothing OrElse IsDBNull(r), -1, CInt(r))
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim r As Object = Database.Scalar(Sql, "@ID", ID)
+        Return If(r Is Nothing OrElse IsDBNull(r), -1, CInt(r))
     End Function
 End Class
 End Namespace

@@ -6,28 +6,13 @@ Partial Public Class DodaciList
 
     ''' <summary>Datum zavedeni dodaciho listu (DOKLADY.Datum_Prijeti, jinak Datum).</summary>
     Public Shared Function DatumZavedeni(ByVal ID As Integer) As Date
-        Dim cm As New SqlCommand("SELECT isnull(Datum_Prijeti, Datum) FROM DOKLADY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Object = cm.ExecuteScalar
-            Return If(v Is Nothing OrElse IsDBNull(v), Now.Date, CDate(v))
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT isnull(Datum_Prijeti, Datum) FROM DOKLADY WHERE ID=@ID", "@ID", ID)
+        Return If(v Is Nothing OrElse IsDBNull(v), Now.Date, CDate(v))
     End Function
 
     ''' <summary>Prijaty dodaci list dodavatele IDDodavatel s cislem Cislo; -1 neni-li.</summary>
     Public Shared Function GetIDbyNumber(ByVal Cislo As String, ByVal IDDodavatel As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM DOKLADY WHERE ID_TypDokladu=@Typ AND ID_DruhDokladu=@Druh AND ID_Kontakt=@Kontakt AND Cislo_Dokladu=@Cislo ORDER BY ID DESC", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Typ", CInt(Vydane.Enums.Typy.Prijate))
-            cm.Parameters.AddWithValue("@Druh", CInt(Vydane.Enums.Druhy.DodaciList))
-            cm.Parameters.AddWithValue("@Kontakt", IDDodavatel)
-            cm.Parameters.AddWithValue("@Cislo", Cislo & "")
-            Return CInt(Val(cm.ExecuteScalar & "-1"))
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Val(Database.Scalar("SELECT TOP 1 ID FROM DOKLADY WHERE ID_TypDokladu=@Typ AND ID_DruhDokladu=@Druh AND ID_Kontakt=@Kontakt AND Cislo_Dokladu=@Cislo ORDER BY ID DESC", "@Typ", CInt(Vydane.Enums.Typy.Prijate), "@Druh", CInt(Vydane.Enums.Druhy.DodaciList), "@Kontakt", IDDodavatel, "@Cislo", Cislo & "") & "-1"))
     End Function
 
     ''' <summary>

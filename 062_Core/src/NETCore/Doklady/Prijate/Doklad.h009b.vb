@@ -11,13 +11,7 @@ Partial Public Class Doklad
 
     ''' <summary>Interni cislo dokladu (DOKLADY.Cislo_Interni).</summary>
     Public Shared Function CisloInterni(ByVal IDDoklad As Integer) As String
-        Dim cm As New SqlCommand("SELECT Cislo_Interni FROM DOKLADY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDDoklad)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Trim(Database.Scalar("SELECT Cislo_Interni FROM DOKLADY WHERE ID=@ID", "@ID", IDDoklad) & "")
     End Function
 
     ''' <summary>Ruzne prijemky polozek, jejichz sloupec Sloupec (ID_Doklad, ID_DodaciList) je ID.</summary>

@@ -19,14 +19,7 @@ Partial Public Class Doklad
             Return CInt(Val(Hodnota("isnull(ID_Stredisko,-1)", ID) & ""))
         End Get
         Set(ByVal value As Integer)
-            Dim cm As New SqlCommand("UPDATE DOKLADY SET ID_Stredisko=@Stredisko WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@Stredisko", value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE DOKLADY SET ID_Stredisko=@Stredisko WHERE ID=@ID", "@Stredisko", value, "@ID", ID)
         End Set
     End Property
 
@@ -115,24 +108,11 @@ Partial Public Class Doklad
 
     ''' <summary>Zapise rezervaci skupiny IDSkupina polozkou IDPolozka dokladu (DOKLADY_Polozky.ID_Skupina).</summary>
     Public Shared Sub ItemReservationInfoSave(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal IDPolozka As Integer, ByVal IDSkupina As Integer)
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Skupina=@Skupina WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
-            cm.Parameters.AddWithValue("@ID", IDPolozka)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY_Polozky SET ID_Skupina=@Skupina WHERE ID=@ID", "@Skupina", IDSkupina, "@ID", IDPolozka)
     End Sub
 
     Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM DOKLADY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM DOKLADY WHERE ID=@ID", "@ID", ID)
     End Function
 
     Private Shared Function Seznam(ByVal SQL As String, ByVal ID As Integer) As List(Of Integer)

@@ -23,13 +23,7 @@ End Class
 Partial Public Class Polozka
     ''' <summary>Prijaty dodaci list (doklad), na kterem je polozka; -1 zadny.</summary>
     Public Shared Function IDDodaciList(ByVal ID As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(ID_Doklad,-1) FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return CInt(Val(cm.ExecuteScalar & ""))
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Val(Database.Scalar("SELECT isnull(ID_Doklad,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID) & ""))
     End Function
 End Class
 End Namespace

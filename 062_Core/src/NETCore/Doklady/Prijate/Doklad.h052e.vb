@@ -12,13 +12,7 @@ Partial Public Class Doklad
 
     ''' <summary>Doklad ma polozky druhu Zobrazeni (Vse = jakekoli, Zbozi = polozky s produktem).</summary>
     Public Shared Function MaPolozky(ByVal ID As Integer, ByVal Zobrazeni As Enums.TypZobrazeniPolozek) As Boolean
-        Dim cm As New SqlCommand("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID" & If(Zobrazeni = Enums.TypZobrazeniPolozek.Zbozi, " AND isnull(ID_Produkt,0)>0", ""), Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return CInt(cm.ExecuteScalar) > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID" & If(Zobrazeni = Enums.TypZobrazeniPolozek.Zbozi, " AND isnull(ID_Produkt,0)>0", ""), "@ID", ID)) > 0
     End Function
 
 End Class

@@ -117,24 +117,12 @@ Public Class Doklad
 
     ''' <summary>Uzamkne doklad proti zmenam (DOKLADY.Uzamceno).</summary>
     Public Shared Sub FullDocumentLock(ByVal ID As Integer)
-        Dim cm As New SqlCommand("UPDATE DOKLADY SET Uzamceno=1 WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY SET Uzamceno=1 WHERE ID=@ID", "@ID", ID)
     End Sub
 
     ''' <summary>Forma uhrady dokladu (DOKLADY.ID_FormaUhrady); bez ni -1.</summary>
     Public Shared Function IDPaymentType(ByVal IDDoklad As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(ID_FormaUhrady,-1) FROM DOKLADY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDDoklad)
-            Return CInt(Val(cm.ExecuteScalar & ""))
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Val(Database.Scalar("SELECT isnull(ID_FormaUhrady,-1) FROM DOKLADY WHERE ID=@ID", "@ID", IDDoklad) & ""))
     End Function
 End Class
 End Namespace

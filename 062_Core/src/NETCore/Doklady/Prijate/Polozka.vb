@@ -3,15 +3,9 @@ Namespace NETCore.Doklady.Prijate
 Partial Public Class Polozka
     ''' <summary>Prijemka, na kterou byla polozka naskladnena (ID_Prijemka); -1 zadna.</summary>
     Public Shared Function IDPrijemka(ByVal ID As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT isnull(ID_Prijemka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Object = cm.ExecuteScalar
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT isnull(ID_Prijemka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
     End Function
 End Class
 End Namespace

@@ -38,15 +38,7 @@ Public Class Prejimka
     End Sub
 
     Private Shared Sub Provest(ByVal SQL As String, ByVal ParamArray Parametry() As Object)
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            For i As Integer = 0 To Parametry.Length - 1 Step 2
-                cm.Parameters.AddWithValue(CStr(Parametry(i)), Parametry(i + 1))
-            Next
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute(SQL, Parametry)
     End Sub
 End Class
 End Namespace

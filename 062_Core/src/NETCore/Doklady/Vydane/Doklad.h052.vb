@@ -40,13 +40,7 @@ Partial Public Class Doklad
 
     ''' <summary>Vsechny polozky dokladu jsou na skladovem dokladu (vydejce); doklad bez polozek je zapsany.</summary>
     Public Shared Function ZapsanoNaSklad(ByVal ID As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1 AND isnull(ID_Produkt,0)>0", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return CInt(cm.ExecuteScalar) = 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1 AND isnull(ID_Produkt,0)>0", "@ID", ID)) = 0
     End Function
 
     ''' <summary>Forma uhrady dokladu (DOKLADY.ID_FormaUhrady); bez ni -1.</summary>
@@ -71,24 +65,12 @@ Partial Public Class Doklad
 
     ''' <summary>Doklad ma polozky.</summary>
     Public Shared Function HasItems(ByVal ID As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return CInt(cm.ExecuteScalar) > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", "@ID", ID)) > 0
     End Function
 
     ''' <summary>Smaze rozpracovany (neulozeny) doklad ID s jeho polozkami a vazbami zaloh.</summary>
     Public Shared Sub DeleteConcept(ByVal ID As Integer)
-        Dim cm As New SqlCommand("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY_VAZBY_Zalohy WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY_VAZBY_Zalohy WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", "@ID", ID)
     End Sub
 
     ''' <summary>Tiskopis, jimz byl doklad naposledy tisten (DOKLADY.ID_LastReport); bez nej -1.</summary>
@@ -124,15 +106,7 @@ Partial Public Class Doklad
     ''' <summary>Bonusova faktura ID cerpa body svymi bonusovymi polozkami: cerpani se zapise znovu podle bodu polozek.</summary>
     Public Shared Sub BonusInvoicePointsRecount(ByVal ID As Integer)
         If Not IsInvoiceBonus(ID) Then Exit Sub
-        Dim t As New DataTable
-        Dim a As New SqlDataAdapter("SELECT ID, isnull(BonusPoints,0) AS Body FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND ID_Typ=@Typ", Database.Connection)
-        a.SelectCommand.Parameters.AddWithValue("@ID", ID)
-        a.SelectCommand.Parameters.AddWithValue("@Typ", CInt(Enums.TypPolozky.Bonus))
-        Try
-            a.Fill(t)
-        Finally
-            Database.Close(a)
-        End Try
+        Dim t As DataTable = Database.Tabulka("SELECT ID, isnull(BonusPoints,0) AS Body FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND ID_Typ=@Typ", "@ID", ID, "@Typ", CInt(Enums.TypPolozky.Bonus))
         For Each r As DataRow In t.Rows
             BonusSystem.BonusPoints.AddUsedPoints(ID, CInt(r("ID")), CDbl(r("Body")), "Prodej za body")
         Next

@@ -6,13 +6,7 @@ Namespace NETCore.Doklady.Vydane
 Partial Public Class Doklad
 
     Private Shared Function Udaj(ByVal SQL As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar(SQL, "@ID", ID)
     End Function
 
     ''' <summary>Proverenii (uroven schvaleni) dokladu (DOKLADY.ID_Provereni); bez ni 0.</summary>
@@ -31,14 +25,7 @@ Partial Public Class Doklad
     End Function
 
     Private Shared Function Udaj(ByVal SQL As String, ByVal ID As Integer, ByVal Druh As Integer) As Object
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@Druh", Druh)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar(SQL, "@ID", ID, "@Druh", Druh)
     End Function
 
     ''' <summary>Datum storna dokladu (DOKLADY.Je_Storno_Datum); dokud neni stornovan, dnesni datum.</summary>
@@ -79,15 +66,8 @@ Partial Public Class Doklad
 
     ''' <summary>ID vydaneho dokladu s cislem Cislo (DOKLADY.Cislo_Dokladu); -1 zadny.</summary>
     Public Shared Function IDDokladu(ByVal Cislo As Object) As Integer
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM DOKLADY WHERE Cislo_Dokladu=@Cislo AND ID_TypDokladu=@Typ ORDER BY ID DESC", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Cislo", Cislo & "")
-            cm.Parameters.AddWithValue("@Typ", CInt(Enums.Typy.Vydane))
-            Dim v As Object = cm.ExecuteScalar
-            Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT TOP 1 ID FROM DOKLADY WHERE Cislo_Dokladu=@Cislo AND ID_TypDokladu=@Typ ORDER BY ID DESC", "@Cislo", Cislo & "", "@Typ", CInt(Enums.Typy.Vydane))
+        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
     End Function
 End Class
 End Namespace

@@ -56,16 +56,7 @@ Partial Public Class Doklad
         Dim Castka As Double = Math.Round(Dluh * Math.Max(Dni, 0) * SazbaPenale, 2, MidpointRounding.AwayFromZero)
         Dim IDPartner As Integer = CInt(Val(Sloupec(ID, "ID_Kontakt", -1) & ""))
         Dim NoveID As Integer = Create(New CreateOptions With {.DruhDokladu = Enums.Druhy.Faktura, .IDPartner = IDPartner, .IDPrijemce = CInt(Val(Sloupec(ID, "ID_Prijemce", IDPartner) & "")), .IDOriginDocument = ID})
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_DruhPohybu, Nazev_2, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve) VALUES (@ID, @Typ, 2, @Nazev, 1, @Castka, @Castka, @Castka)", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", NoveID)
-            cm.Parameters.AddWithValue("@Typ", CInt(Enums.TypPolozky.Text))
-            cm.Parameters.AddWithValue("@Nazev", "Penále k dokladu " & CisloDokladu(ID) & " (" & Dni & " dní po splatnosti)")
-            cm.Parameters.AddWithValue("@Castka", Castka)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_DruhPohybu, Nazev_2, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve) VALUES (@ID, @Typ, 2, @Nazev, 1, @Castka, @Castka, @Castka)", "@ID", NoveID, "@Typ", CInt(Enums.TypPolozky.Text), "@Nazev", "Penále k dokladu " & CisloDokladu(ID) & " (" & Dni & " dní po splatnosti)", "@Castka", Castka)
         PrepocetDokladu(NoveID)
         Return NoveID
     End Function

@@ -18,14 +18,8 @@ Public Class Doklad
     ''' <summary>Doprava dokladu (DOKLADY.ID_Doprava); doklad bez dopravy nebo neexistujici da -1.</summary>
     Public Shared ReadOnly Property IDDoprava(ByVal ID As Integer) As Integer
         Get
-            Dim cm As New SqlCommand("SELECT ID_Doprava FROM DOKLADY WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Dim r As Object = cm.ExecuteScalar
-                Return If(r Is Nothing OrElse IsDBNull(r), -1, CInt(r))
-            Finally
-                Database.Close(cm)
-            End Try
+            Dim r As Object = Database.Scalar("SELECT ID_Doprava FROM DOKLADY WHERE ID=@ID", "@ID", ID)
+            Return If(r Is Nothing OrElse IsDBNull(r), -1, CInt(r))
         End Get
     End Property
 
@@ -67,13 +61,7 @@ Public Class Doklad
     End Sub
 
     Public Shared Function CisloDokladu(ByVal ID As Integer) As String
-        Dim cmd As New SqlCommand("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", Core.NETCore.Database.Connection)
-        Try
-            cmd.Parameters.AddWithValue("@ID", ID)
-            Return Trim(cmd.ExecuteScalar & "")
-        Finally
-            Core.NETCore.Database.Close(cmd)
-        End Try
+        Return Trim(Core.NETCore.Database.Scalar("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", "@ID", ID) & "")
     End Function
 
     ''' <summary>Volby zalozeni vydaneho dokladu (Create).</summary>
@@ -114,13 +102,7 @@ Public Class Doklad
     End Function
 
     Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM DOKLADY WITH (NOLOCK) WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM DOKLADY WITH (NOLOCK) WHERE ID=@ID", "@ID", ID)
     End Function
 
     ''' <summary>Cizi mena dokladu; -1, kdyz ji doklad nema nebo doklad neni.</summary>
@@ -235,14 +217,7 @@ Public Class Doklad
     End Function
 
     Private Shared Sub ZapsatSloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Hodnota As Object)
-        Dim cm As New SqlCommand("UPDATE DOKLADY SET " & Nazev & "=@H WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@H", Hodnota)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY SET " & Nazev & "=@H WHERE ID=@ID", "@H", Hodnota, "@ID", ID)
     End Sub
 End Class
 End Namespace

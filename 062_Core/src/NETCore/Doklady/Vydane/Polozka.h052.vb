@@ -30,14 +30,7 @@ Partial Public Class Polozka
             Return Castka("BonusPoints", ID)
         End Get
         Set(ByVal value As Double)
-            Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET BonusPoints=@B WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@B", value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE DOKLADY_Polozky SET BonusPoints=@B WHERE ID=@ID", "@B", value, "@ID", ID)
         End Set
     End Property
 
@@ -47,15 +40,7 @@ Partial Public Class Polozka
     End Function
 
     Private Shared Sub Prikaz(ByVal SQL As String, ByVal ParamArray Hodnoty() As Object)
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            For i As Integer = 0 To Hodnoty.Length - 1
-                cm.Parameters.AddWithValue("@P" & i, Hodnoty(i))
-            Next
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute(SQL, Database.Poradi("@P", Hodnoty))
     End Sub
 
     ''' <summary>
@@ -111,14 +96,7 @@ Partial Public Class Polozka
 
     ''' <summary>Vazane zbozi ke vsem polozkam dokladu IDDoklad (AddChainedItem); True, kdyz nejake pribylo.</summary>
     Public Shared Function AddChainedItems(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer) As Boolean
-        Dim t As New DataTable
-        Dim a As New SqlDataAdapter("SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Polozka_Vazana,0)<1", Database.Connection)
-        a.SelectCommand.Parameters.AddWithValue("@ID", IDDoklad)
-        Try
-            a.Fill(t)
-        Finally
-            Database.Close(a)
-        End Try
+        Dim t As DataTable = Database.Tabulka("SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Polozka_Vazana,0)<1", "@ID", IDDoklad)
         Dim n As Integer = 0
         For Each r As DataRow In t.Rows
             n += AddChainedItem(Session, IDDoklad, CInt(r("ID")))

@@ -7,13 +7,7 @@ Namespace NETCore.Doklady.Vydane
 ''' </summary>
 Public Class Polozka
     Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM DOKLADY_Polozky WITH (NOLOCK) WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM DOKLADY_Polozky WITH (NOLOCK) WHERE ID=@ID", "@ID", ID)
     End Function
 
     Private Shared Function Cislo(ByVal Sloupec As String, ByVal ID As Integer) As Integer
@@ -32,14 +26,7 @@ Public Class Polozka
             Return Cislo("ID_Doklad", ID)
         End Get
         Set(ByVal value As Integer)
-            Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Doklad=@D WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@D", value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE DOKLADY_Polozky SET ID_Doklad=@D WHERE ID=@ID", "@D", value, "@ID", ID)
         End Set
     End Property
 
@@ -49,14 +36,7 @@ Public Class Polozka
             Return Cislo("ID_Prijemka", ID)
         End Get
         Set(ByVal value As Integer)
-            Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Prijemka=@V WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@V", value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE DOKLADY_Polozky SET ID_Prijemka=@V WHERE ID=@ID", "@V", value, "@ID", ID)
         End Set
     End Property
 
@@ -149,13 +129,7 @@ Public Class Polozka
     Public Shared Function CopyItemOut(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDPolozka As Integer, ByVal IDDoklad As Integer, ByVal Negate As Boolean,
                                        ByVal SlevaProcenta As Double, ByVal IDProdejce As Integer, ByVal IDReklamace As Integer, ByVal Mnozstvi As Double) As Integer
         If Mnozstvi = 0 Then
-            Dim cm As New SqlCommand("SELECT Mnozstvi_Vydej FROM DOKLADY_Polozky WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", IDPolozka)
-                Mnozstvi = Val(cm.ExecuteScalar & "")
-            Finally
-                Database.Close(cm)
-            End Try
+            Mnozstvi = Val(Database.Scalar("SELECT Mnozstvi_Vydej FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", IDPolozka) & "")
         End If
         Return CopyItemOut(Session, IDPolozka, IDDoklad, Negate, -1, False, SlevaProcenta, IDProdejce, IDReklamace, Mnozstvi)
     End Function

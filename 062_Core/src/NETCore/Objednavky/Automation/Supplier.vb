@@ -132,13 +132,7 @@ Public Class Supplier
                     Dim Odberatelu As List(Of Integer) = Dodavatele.Polozka.ObjednavkyOdberatelu(Item.CustomerItemID)
                     Dodavatele.Polozka.Delete(Item.CustomerItemID)
                     For Each IDPolozka As Integer In Odberatelu
-                        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET Objednano=0 WHERE ID=@ID", Database.Connection)
-                        Try
-                            cm.Parameters.AddWithValue("@ID", IDPolozka)
-                            cm.ExecuteNonQuery()
-                        Finally
-                            Database.Close(cm)
-                        End Try
+                        Database.Execute("UPDATE OBJEDNAVKY_Polozky SET Objednano=0 WHERE ID=@ID", "@ID", IDPolozka)
                     Next
             End Select
         Next

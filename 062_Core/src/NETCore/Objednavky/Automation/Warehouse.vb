@@ -44,29 +44,14 @@ Public Class Warehouse
                 Objednavky.Add(IDDodavatel, IDObj)
             End If
             Dim IDPolozka As Integer = Dodavatele.Objednavka.CreateItem(IDDodavatel, Objednavky(IDDodavatel), CInt(P(1)), CInt(P(3)), Chybi)
-            Dim cv As New SqlCommand("INSERT INTO OBJEDNAVKY_Polozky_Vazby (ID_Polozka, ID_PolozkaOdberatele, Mnozstvi) VALUES (@P, @O, @M)", Database.Connection)
-            Try
-                cv.Parameters.AddWithValue("@P", IDPolozka)
-                cv.Parameters.AddWithValue("@O", CInt(P(0)))
-                cv.Parameters.AddWithValue("@M", Chybi)
-                cv.ExecuteNonQuery()
-            Finally
-                Database.Close(cv)
-            End Try
+            Database.Execute("INSERT INTO OBJEDNAVKY_Polozky_Vazby (ID_Polozka, ID_PolozkaOdberatele, Mnozstvi) VALUES (@P, @O, @M)", "@P", IDPolozka, "@O", CInt(P(0)), "@M", Chybi)
             Pocet += 1
         Next
         Return Pocet
     End Function
 
     Private Shared Function OtevrenaObjednavka(ByVal IDDodavatel As Integer, ByVal IDSklad As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT TOP 1 ID FROM OBJEDNAVKY WHERE ID_Typ=2 AND ID_Kontakt=@D AND ID_Sklad=@S AND isnull(Je_Odeslano,0)=0 AND isnull(Je_Vyrizeno,0)=0 ORDER BY ID DESC", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@D", IDDodavatel)
-            cm.Parameters.AddWithValue("@S", IDSklad)
-            Return CInt(Val(cm.ExecuteScalar() & ""))
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Val(Database.Scalar("SELECT TOP 1 ID FROM OBJEDNAVKY WHERE ID_Typ=2 AND ID_Kontakt=@D AND ID_Sklad=@S AND isnull(Je_Odeslano,0)=0 AND isnull(Je_Vyrizeno,0)=0 ORDER BY ID DESC", "@D", IDDodavatel, "@S", IDSklad) & ""))
     End Function
 End Class
 End Namespace

@@ -35,15 +35,7 @@ Partial Public Class Objednavka
     Public Shared Function CreateItem(ByVal IDDodavatel As Integer, ByVal IDObjednavka As Integer, ByVal IDSkupina As Integer, ByVal IDKarta As Integer, ByVal Mnozstvi As Double, ByVal IDPolozkaOdberatel As Integer, ByVal Vazba As Boolean) As Integer
         Dim ID As Integer = CreateItem(IDDodavatel, IDObjednavka, IDSkupina, IDKarta, Mnozstvi)
         If Vazba AndAlso ID > 0 AndAlso IDPolozkaOdberatel > 0 Then
-            Dim cm As New SqlCommand("INSERT INTO OBJEDNAVKY_Polozky_Vazby (ID_Polozka, ID_PolozkaOdberatele, Mnozstvi, ID_Pripad) VALUES (@P, @O, @M, -1)", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@P", ID)
-                cm.Parameters.AddWithValue("@O", IDPolozkaOdberatel)
-                cm.Parameters.AddWithValue("@M", Mnozstvi)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("INSERT INTO OBJEDNAVKY_Polozky_Vazby (ID_Polozka, ID_PolozkaOdberatele, Mnozstvi, ID_Pripad) VALUES (@P, @O, @M, -1)", "@P", ID, "@O", IDPolozkaOdberatel, "@M", Mnozstvi)
             Polozka.UpdateCustomerOrders(ID)
         End If
         Return ID

@@ -6,13 +6,7 @@ Partial Public Class Objednavka
     ''' (053 FrmVydejObjednavek, nastroj Zrusit). Vraci True.
     ''' </summary>
     Public Shared Function FinishOrder(ByVal ID As Integer) As Boolean
-        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Zruseno = isnull(Mnozstvi,0) - isnull(Mnozstvi_Dodano,0) WHERE ID_Objednavka=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Zruseno = isnull(Mnozstvi,0) - isnull(Mnozstvi_Dodano,0) WHERE ID_Objednavka=@ID", "@ID", ID)
         Uzavreno(ID) = True
         Return True
     End Function

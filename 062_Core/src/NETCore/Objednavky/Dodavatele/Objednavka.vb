@@ -34,36 +34,17 @@ Public Class Objednavka
         Set(ByVal value As Boolean)
             ZapsatPriznak(ID, "Je_Odeslano", value)
             If value Then
-                Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET Datum_Odeslani=getdate() WHERE ID=@ID AND Datum_Odeslani IS NULL", Database.Connection)
-                Try
-                    cm.Parameters.AddWithValue("@ID", ID)
-                    cm.ExecuteNonQuery()
-                Finally
-                    Database.Close(cm)
-                End Try
+                Database.Execute("UPDATE OBJEDNAVKY SET Datum_Odeslani=getdate() WHERE ID=@ID AND Datum_Odeslani IS NULL", "@ID", ID)
             End If
         End Set
     End Property
 
     Private Shared Function Priznak(ByVal ID As Integer, ByVal Sloupec As String) As Boolean
-        Dim cm As New SqlCommand("SELECT isnull(" & Sloupec & ",0) FROM OBJEDNAVKY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return Val(cm.ExecuteScalar() & "") = 1
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT isnull(" & Sloupec & ",0) FROM OBJEDNAVKY WHERE ID=@ID", "@ID", ID) & "") = 1
     End Function
 
     Private Shared Sub ZapsatPriznak(ByVal ID As Integer, ByVal Sloupec As String, ByVal Hodnota As Boolean)
-        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET " & Sloupec & "=@H WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@H", If(Hodnota, 1, 0))
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE OBJEDNAVKY SET " & Sloupec & "=@H WHERE ID=@ID", "@H", If(Hodnota, 1, 0), "@ID", ID)
     End Sub
 
     ''' <summary>
@@ -129,27 +110,14 @@ Public Class Objednavka
 
     ''' <summary>Dodavatel objednavky (OBJEDNAVKY.ID_Kontakt); -1, kdyz objednavka neni.</summary>
     Public Shared Function IDDodavatel(ByVal ID As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT ID_Kontakt FROM OBJEDNAVKY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v = cm.ExecuteScalar()
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v = Database.Scalar("SELECT ID_Kontakt FROM OBJEDNAVKY WHERE ID=@ID", "@ID", ID)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
     End Function
 
     ''' <summary>Prevede objednavku ID na dodavatele IDDodavatelNovy; True, kdyz se prevedla.</summary>
     Public Shared Function ZmenitDodavatele(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal IDDodavatelNovy As Integer) As Boolean
-        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET ID_Kontakt=@D WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@D", IDDodavatelNovy)
-            cm.Parameters.AddWithValue("@ID", ID)
-            If cm.ExecuteNonQuery() = 0 Then Return False
-        Finally
-            Database.Close(cm)
-        End Try
+        If Database.Execute("UPDATE OBJEDNAVKY SET ID_Kontakt=@D WHERE ID=@ID", "@D", IDDodavatelNovy, "@ID", ID) = 0 Then Return False
         ChangeLog.Logger.WriteLog(ID, ChangeLog.Enums.RecordTypes.Objednavka_Dodavatel, ChangeLog.Enums.RecordChangeTypes.Changed, "Změna dodavatele objednávky: " & Cislo(ID))
         Return True
     End Function

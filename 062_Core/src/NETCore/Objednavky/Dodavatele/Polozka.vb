@@ -33,13 +33,7 @@ Public Class Polozka
     ''' <summary>Objednavka, do niz polozka patri; nastavenim se polozka presune.</summary>
     Public Shared Property IDObjednavka(ByVal ID As Integer) As Integer
         Get
-            Dim cm As New SqlCommand("SELECT ID_Objednavka FROM OBJEDNAVKY_Polozky WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", ID)
-                Return CInt(Val(cm.ExecuteScalar() & ""))
-            Finally
-                Database.Close(cm)
-            End Try
+            Return CInt(Val(Database.Scalar("SELECT ID_Objednavka FROM OBJEDNAVKY_Polozky WHERE ID=@ID", "@ID", ID) & ""))
         End Get
         Set(ByVal value As Integer)
             Provest("UPDATE OBJEDNAVKY_Polozky SET ID_Objednavka=@H WHERE ID=@ID", ID, value)

@@ -104,28 +104,14 @@ Partial Public Class Objednavka
                 Prikaz.Add(S & "_Cizi=isnull(" & S & ",0)/@F")
             End If
         Next
-        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET " & String.Join(", ", Prikaz) & ", Kurz=@Kurz WHERE ID_Objednavka=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@F", F)
-            cm.Parameters.AddWithValue("@Kurz", Kurz)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-            Return True
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE OBJEDNAVKY_Polozky SET " & String.Join(", ", Prikaz) & ", Kurz=@Kurz WHERE ID_Objednavka=@ID", "@F", F, "@Kurz", Kurz, "@ID", ID)
+        Return True
     End Function
 
     ''' <summary>Prida objednavku k rychle expedici; Vynutit ji prida i tam, kde sklad uvolnuje objednavky jinak nez ihned.</summary>
     Public Overloads Shared Function AddToFastRelease(ByVal ID As Integer, ByVal Vynutit As Boolean) As Boolean
         If Not Vynutit Then Return AddToFastRelease(ID)
-        Dim cm As New SqlCommand("INSERT INTO OBJEDNAVKY_FastRelease (IDSklad, IDStredisko, IDObjednavka, DateCreated, Commited) SELECT ID_Sklad, ID_Stredisko, ID, GetDate(), 0 FROM OBJEDNAVKY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteNonQuery() > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Execute("INSERT INTO OBJEDNAVKY_FastRelease (IDSklad, IDStredisko, IDObjednavka, DateCreated, Commited) SELECT ID_Sklad, ID_Stredisko, ID, GetDate(), 0 FROM OBJEDNAVKY WHERE ID=@ID", "@ID", ID) > 0
     End Function
 End Class
 End Namespace

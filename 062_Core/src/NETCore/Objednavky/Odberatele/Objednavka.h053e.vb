@@ -55,35 +55,16 @@ Partial Public Class Objednavka
     ''' <summary>Polozka IDPolozka se u dodavatele neobjednava (OBJEDNAVKY_Polozky.Neobjednavat).</summary>
     Public Shared Property Neobjednavat(ByVal IDPolozka As Integer) As Boolean
         Get
-            Dim cm As New SqlCommand("SELECT isnull(Neobjednavat,0) FROM OBJEDNAVKY_Polozky WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@ID", IDPolozka)
-                Return Val(cm.ExecuteScalar() & "") = 1
-            Finally
-                Database.Close(cm)
-            End Try
+            Return Val(Database.Scalar("SELECT isnull(Neobjednavat,0) FROM OBJEDNAVKY_Polozky WHERE ID=@ID", "@ID", IDPolozka) & "") = 1
         End Get
         Set(ByVal value As Boolean)
-            Dim cm As New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET Neobjednavat=@H WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@H", If(value, 1, 0))
-                cm.Parameters.AddWithValue("@ID", IDPolozka)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE OBJEDNAVKY_Polozky SET Neobjednavat=@H WHERE ID=@ID", "@H", If(value, 1, 0), "@ID", IDPolozka)
         End Set
     End Property
 
     ''' <summary>Dokonceni zalozene objednavky (po vlozeni polozek): castka objednavky je soucet jejich polozek. True, kdyz objednavka existuje.</summary>
     Public Shared Function CommitOrderCreated(ByVal ID As Integer) As Boolean
-        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY SET Castka_Cizi=(SELECT sum(isnull(Cena_Celkem_PoSleve,0)) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID) WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteNonQuery() > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Execute("UPDATE OBJEDNAVKY SET Castka_Cizi=(SELECT sum(isnull(Cena_Celkem_PoSleve,0)) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID) WHERE ID=@ID", "@ID", ID) > 0
     End Function
 End Class
 End Namespace

@@ -32,16 +32,8 @@ Partial Public Class Objednavka
                 Prikaz.Add(S & "_Cizi=isnull(" & S & ",0)/@F")
             End If
         Next
-        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET " & String.Join(", ", Prikaz) & ", Kurz=@Kurz WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@F", F)
-            cm.Parameters.AddWithValue("@Kurz", Kurz)
-            cm.Parameters.AddWithValue("@ID", IDPolozka)
-            cm.ExecuteNonQuery()
-            Return True
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE OBJEDNAVKY_Polozky SET " & String.Join(", ", Prikaz) & ", Kurz=@Kurz WHERE ID=@ID", "@F", F, "@Kurz", Kurz, "@ID", IDPolozka)
+        Return True
     End Function
 
     ''' <summary>Zrusi vse, co u polozek objednavky zbyva dodat (Mnozstvi_Zruseno = Mnozstvi - Mnozstvi_Dodano).</summary>

@@ -53,13 +53,7 @@ Partial Public Class Objednavka
     End Function
 
     Private Shared Function Precist(ByVal ID As Integer, ByVal Sloupec As String) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM OBJEDNAVKY WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar()
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM OBJEDNAVKY WHERE ID=@ID", "@ID", ID)
     End Function
 
     Private Shared Sub Provest(ByVal Sql As String, ByVal ID As Integer, ByVal Hodnota As Object)

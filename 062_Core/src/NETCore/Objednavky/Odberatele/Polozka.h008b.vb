@@ -5,14 +5,8 @@ Partial Public Class Polozka
 
     ''' <summary>Objednavka polozky ID (-1 bez polozky).</summary>
     Public Shared Function IDObjednavka(ByVal ID As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT ID_Objednavka FROM OBJEDNAVKY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
-            Return If(v > 0, v, -1)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Integer = CInt(Val(Database.Scalar("SELECT ID_Objednavka FROM OBJEDNAVKY_Polozky WHERE ID=@ID", "@ID", ID) & ""))
+        Return If(v > 0, v, -1)
     End Function
 
 End Class

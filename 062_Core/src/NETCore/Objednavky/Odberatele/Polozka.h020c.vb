@@ -8,14 +8,7 @@ Partial Public Class Polozka
             Return Mnozstvi(ID, "ForceRelease", "OBJEDNAVKY_Polozky") = 1
         End Get
         Set(ByVal value As Boolean)
-            Dim cm As New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET ForceRelease=@H WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@H", If(value, 1, 0))
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE OBJEDNAVKY_Polozky SET ForceRelease=@H WHERE ID=@ID", "@H", If(value, 1, 0), "@ID", ID)
         End Set
     End Property
 End Class

@@ -45,24 +45,11 @@ Partial Public Class Polozka
     End Property
 
     Friend Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM OBJEDNAVKY_Polozky WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar()
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM OBJEDNAVKY_Polozky WHERE ID=@ID", "@ID", ID)
     End Function
 
     Private Shared Sub Zapsat(ByVal ID As Integer, ByVal Sloupec As String, ByVal Hodnota As Integer)
-        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET " & Sloupec & "=@H WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@H", Hodnota)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE OBJEDNAVKY_Polozky SET " & Sloupec & "=@H WHERE ID=@ID", "@H", Hodnota, "@ID", ID)
     End Sub
 End Class
 End Namespace

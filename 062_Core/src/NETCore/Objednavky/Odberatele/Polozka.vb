@@ -8,13 +8,7 @@ Public Class Polozka
     Public Shared Function Delete(ByVal ID As Integer, ByVal Vynutit As Boolean, ByVal DistributedOrder As Boolean) As Boolean
         Dim Tabulka As String = If(DistributedOrder, "OBJEDNAVKY_Polozky_Distributors", "OBJEDNAVKY_Polozky")
         If Not Vynutit AndAlso Mnozstvi(ID, "Mnozstvi_Dodano", Tabulka) > 0 Then Return False
-        Dim cm As New SqlCommand("DELETE FROM " & Tabulka & " WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("DELETE FROM " & Tabulka & " WHERE ID=@ID", "@ID", ID)
         Return True
     End Function
 
@@ -38,37 +32,17 @@ Public Class Polozka
             Return Mnozstvi(ID, "Mnozstvi_Zruseno", "OBJEDNAVKY_Polozky")
         End Get
         Set(ByVal value As Double)
-            Dim cm As New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Zruseno=@H WHERE ID=@ID", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@H", value)
-                cm.Parameters.AddWithValue("@ID", ID)
-                cm.ExecuteNonQuery()
-            Finally
-                Database.Close(cm)
-            End Try
+            Database.Execute("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Zruseno=@H WHERE ID=@ID", "@H", value, "@ID", ID)
         End Set
     End Property
 
     Private Shared Function Mnozstvi(ByVal ID As Integer, ByVal Sloupec As String, ByVal Tabulka As String) As Double
-        Dim cm As New SqlCommand("SELECT isnull(" & Sloupec & ",0) FROM " & Tabulka & " WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return Val(cm.ExecuteScalar() & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT isnull(" & Sloupec & ",0) FROM " & Tabulka & " WHERE ID=@ID", "@ID", ID) & "")
     End Function
 
     ''' <summary>Pricte Mnozstvi k dodanemu mnozstvi polozky (OBJEDNAVKY_Polozky.Mnozstvi_Dodano).</summary>
     Public Shared Sub AddMJDodano(ByVal ID As Integer, ByVal Mnozstvi As Double)
-        Dim cm As New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Dodano=isnull(Mnozstvi_Dodano,0)+@H WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@H", Mnozstvi)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Dodano=isnull(Mnozstvi_Dodano,0)+@H WHERE ID=@ID", "@H", Mnozstvi, "@ID", ID)
     End Sub
 End Class
 End Namespace

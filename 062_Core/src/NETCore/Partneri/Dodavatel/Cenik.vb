@@ -6,13 +6,7 @@ Namespace NETCore.Partneri.Dodavatel
 Public Class Cenik
 
     Friend Shared Sub Provest(ByVal Sql As String, ByVal ID As Integer)
-        Dim cm As New SqlCommand(Sql, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute(Sql, "@ID", ID)
     End Sub
 
     ''' <summary>Smaze cely cenik dodavatele.</summary>
@@ -89,14 +83,8 @@ Public Class CenikEP
 
     ''' <summary>Dodavatel polozky ceniku cenovych portalu; -1, kdyz polozka neni.</summary>
     Public Shared Function IDSupplier(ByVal IDPolozka As Integer) As Integer
-        Dim cm As New SqlCommand("SELECT ID_Kontakt FROM SYSTEM_Kontakty_CenikEP WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDPolozka)
-            Dim v As Integer = CInt(Val(cm.ExecuteScalar & ""))
-            Return If(v > 0, v, -1)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Integer = CInt(Val(Database.Scalar("SELECT ID_Kontakt FROM SYSTEM_Kontakty_CenikEP WHERE ID=@ID", "@ID", IDPolozka) & ""))
+        Return If(v > 0, v, -1)
     End Function
 
     Public Shared Sub Delete(ByVal IDPolozka As Integer)

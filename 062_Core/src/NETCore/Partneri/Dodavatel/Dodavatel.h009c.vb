@@ -7,15 +7,9 @@ Partial Public Class Dodavatel
 
     ''' <summary>ID prvniho kontaktu, jehoz on-line sluzba (SYSTEM_Kontakty.OnlineWSType) je Typ; -1, kdyz zadny neni.</summary>
     Public Shared Function GetPartnerByWSType(ByVal Typ As OnLine.Suppliers) As Integer
-        Dim cm As New SqlCommand("SELECT min(ID) FROM SYSTEM_Kontakty WHERE OnlineWSType=@Typ", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Typ", CInt(Typ))
-            Dim v As Object = cm.ExecuteScalar()
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim v As Object = Database.Scalar("SELECT min(ID) FROM SYSTEM_Kontakty WHERE OnlineWSType=@Typ", "@Typ", CInt(Typ))
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
     End Function
 
 End Class

@@ -63,14 +63,7 @@ Partial Public Class Dodavatel
 
     ''' <summary>Nastaveni on-line sluzby dodavatele ID pro stredisko IDStredisko (XML); prazdne, kdyz neni.</summary>
     Public Shared Function OnlineWSConfiguration(ByVal ID As Integer, ByVal IDStredisko As Integer) As String
-        Dim cm As New SqlCommand("SELECT OnlineWSConfiguration FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID AND IDStredisko=@IDStredisko", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@IDStredisko", IDStredisko)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Trim(Database.Scalar("SELECT OnlineWSConfiguration FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID AND IDStredisko=@IDStredisko", "@ID", ID, "@IDStredisko", IDStredisko) & "")
     End Function
 
 End Class

@@ -24,14 +24,7 @@ Partial Public Class UI
             iZapsat = Zapsat
             iContext = Threading.SynchronizationContext.Current
             Dim Kod As String = ""
-            Dim cm As New SqlCommand("SELECT TOP 1 Kod_Zbozi FROM SKLAD_Produkty WHERE ID_Parent=@S AND ID_Dodavatel=@D", Database.Connection)
-            Try
-                cm.Parameters.AddWithValue("@S", IDSkupina)
-                cm.Parameters.AddWithValue("@D", IDDodavatel)
-                Kod = Trim(cm.ExecuteScalar() & "")
-            Finally
-                Database.Close(cm)
-            End Try
+            Kod = Trim(Database.Scalar("SELECT TOP 1 Kod_Zbozi FROM SKLAD_Produkty WHERE ID_Parent=@S AND ID_Dodavatel=@D", "@S", IDSkupina, "@D", IDDodavatel) & "")
             If Kod = "" Then Exit Sub
             iController = New OnlineWSController(CType(WSType, Suppliers), Dodavatel.OnlineWSConfiguration(IDDodavatel, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko))
             iController.GetItemsAsync(New List(Of wsStateRequestItem) From {New wsStateRequestItem(IDSkupina, "", Kod, "")})

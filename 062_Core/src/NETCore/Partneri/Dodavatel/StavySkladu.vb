@@ -7,19 +7,7 @@ Namespace NETCore.Partneri.Dodavatel
 Public Class StavySkladu
 
     Public Shared Sub CreateItem(ByVal IDDodavatel As Integer, ByVal Kod As String, ByVal Mnozstvi As Double, ByVal Znacka As String, ByVal Pobocka As String, ByVal Prefix As String, ByVal IDPobocka As Integer)
-        Dim cm As New SqlCommand("INSERT INTO SYSTEM_Kontakty_Dodavatele_StavSkladu (ID_Partner, Kod_Zbozi, MJ_Skladem, Znacka, Pobocka, Prefix, IDPobocka, DatumAktualizace) VALUES (@ID, @Kod, @MJ, @Znacka, @Pobocka, @Prefix, @IDPobocka, GETDATE())", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDDodavatel)
-            cm.Parameters.AddWithValue("@Kod", Kod)
-            cm.Parameters.AddWithValue("@MJ", Mnozstvi)
-            cm.Parameters.AddWithValue("@Znacka", Znacka)
-            cm.Parameters.AddWithValue("@Pobocka", Pobocka)
-            cm.Parameters.AddWithValue("@Prefix", Prefix)
-            cm.Parameters.AddWithValue("@IDPobocka", IDPobocka)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("INSERT INTO SYSTEM_Kontakty_Dodavatele_StavSkladu (ID_Partner, Kod_Zbozi, MJ_Skladem, Znacka, Pobocka, Prefix, IDPobocka, DatumAktualizace) VALUES (@ID, @Kod, @MJ, @Znacka, @Pobocka, @Prefix, @IDPobocka, GETDATE())", "@ID", IDDodavatel, "@Kod", Kod, "@MJ", Mnozstvi, "@Znacka", Znacka, "@Pobocka", Pobocka, "@Prefix", Prefix, "@IDPobocka", IDPobocka)
     End Sub
 
     ''' <summary>Odstrani polozku stavu skladu ID.</summary>
@@ -63,13 +51,7 @@ Public Class StavySkladu
 
     ''' <summary>Nazev skladu (pobocky) dodavatele GALLENEX podle jeho cisla, jak ho uvadi stav skladu dodavatele; "" neni-li.</summary>
     Public Shared Function GetGALLENEXStrediskoNazev(ByVal IDPobocka As Integer) As String
-        Dim cm As New SqlCommand("SELECT TOP 1 Pobocka FROM SYSTEM_Kontakty_Dodavatele_StavSkladu WHERE IDPobocka=@ID AND isnull(Pobocka,'')<>''", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDPobocka)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Trim(Database.Scalar("SELECT TOP 1 Pobocka FROM SYSTEM_Kontakty_Dodavatele_StavSkladu WHERE IDPobocka=@ID AND isnull(Pobocka,'')<>''", "@ID", IDPobocka) & "")
     End Function
 
 End Class

@@ -95,16 +95,10 @@ Public Class Polozka_Produkt
     Private Sub Najit()
         Dim Kod As String = Trim(txt_KodZbozi.Text)
         ' S GetPodprodukt se hleda produkt skupiny (radek s ID_Parent) podle jeho kodu nebo kodu skupiny.
-        Dim cm As New SqlCommand(If(GetPodprodukt, "SELECT TOP 1 P.ID FROM SKLAD_Produkty P LEFT JOIN SKLAD_Produkty S ON S.ID=P.ID_Parent WHERE P.ID_Parent>0 AND (P.Kod_Zbozi=@Kod OR S.Kod_Zbozi=@Kod) ORDER BY P.ID", "SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod ORDER BY ID"), Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Kod", Kod)
-            Dim o As Object = cm.ExecuteScalar
-            Dim ID As Integer = If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
-            If GetPodprodukt Then IDPodprodukt = ID Else IDSkupina = ID
-            If ID = -1 Then txt_KodZbozi.Text = Kod
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim o As Object = Database.Scalar(If(GetPodprodukt, "SELECT TOP 1 P.ID FROM SKLAD_Produkty P LEFT JOIN SKLAD_Produkty S ON S.ID=P.ID_Parent WHERE P.ID_Parent>0 AND (P.Kod_Zbozi=@Kod OR S.Kod_Zbozi=@Kod) ORDER BY P.ID", "SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod ORDER BY ID"), "@Kod", Kod)
+        Dim ID As Integer = If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+        If GetPodprodukt Then IDPodprodukt = ID Else IDSkupina = ID
+        If ID = -1 Then txt_KodZbozi.Text = Kod
         RaiseEvent ev_IDCahnge(If(GetPodprodukt, iIDPodprodukt, iIDSkupina))
     End Sub
 

@@ -18,14 +18,7 @@ Public Class ctlNazvy
 
     ''' <summary>Nacte nazvy, ktere obsahuji Filtr (prazdny: vsechny).</summary>
     Public Sub Nacist(ByVal Filtr As String)
-        Dim dt As New DataTable
-        Dim da As New SqlDataAdapter("SELECT ID, Nazev FROM SKLAD_CIS_Nazvy WHERE Nazev LIKE @Filtr ORDER BY Nazev", Database.Connection)
-        Try
-            da.SelectCommand.Parameters.AddWithValue("@Filtr", "%" & Filtr & "%")
-            da.Fill(dt)
-        Finally
-            Database.Close(da)
-        End Try
+        Dim dt As DataTable = Database.Tabulka("SELECT ID, Nazev FROM SKLAD_CIS_Nazvy WHERE Nazev LIKE @Filtr ORDER BY Nazev", "@Filtr", "%" & Filtr & "%")
         Grd.DataSource = dt
     End Sub
 

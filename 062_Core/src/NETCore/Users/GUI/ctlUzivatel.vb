@@ -127,13 +127,7 @@ Public Class ctlUzivatel
     End Sub
 
     Private Shared Function JePokladna(ByVal IDUser As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT isnull(Is_Pokladna,0) FROM UZIVATELE WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDUser)
-            Return Val(cm.ExecuteScalar & "") = 1
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT isnull(Is_Pokladna,0) FROM UZIVATELE WHERE ID=@ID", "@ID", IDUser) & "") = 1
     End Function
 
     Protected Overrides Sub OnHandleCreated(e As EventArgs)

@@ -30,13 +30,7 @@ Public Class Location
 
     ''' <summary>Nazev pozice s danym ID ("" kdyz neni).</summary>
     Public Shared Function GetPoziceNazev(ByVal ID As Integer) As String
-        Dim cm As New SqlCommand("SELECT Position FROM (" & TablePositionsWithPattern & ") P WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return Trim(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Trim(Database.Scalar("SELECT Position FROM (" & TablePositionsWithPattern & ") P WHERE ID=@ID", "@ID", ID) & "")
     End Function
 
     ''' <summary>

@@ -5,35 +5,16 @@ Partial Public Class Karta
 
     ''' <summary>Kartu lze odstranit: nema zadny pohyb (DOKLADY_Polozky) a nic skladem.</summary>
     Public Shared Function IsDeletable(ByVal ID As Integer) As Boolean
-        Dim cm As New SqlCommand("SELECT CASE WHEN EXISTS (SELECT 1 FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID) OR isnull((SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID),0) <> 0 THEN 0 ELSE 1 END", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return Val(cm.ExecuteScalar & "") = 1
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT CASE WHEN EXISTS (SELECT 1 FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID) OR isnull((SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID),0) <> 0 THEN 0 ELSE 1 END", "@ID", ID) & "") = 1
     End Function
 
     ''' <summary>Odstrani kartu ID; vrati, zda nejakou kartu odstranil.</summary>
     Public Shared Function Delete(ByVal ID As Integer) As Boolean
-        Dim cm As New SqlCommand("DELETE FROM SKLAD_Karty WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteNonQuery() > 0
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Execute("DELETE FROM SKLAD_Karty WHERE ID=@ID", "@ID", ID) > 0
     End Function
 
     Private Shared Function Soucet(ByVal SQL As String, ByVal ID As Integer, Optional ByVal Typ As Integer = 0) As Double
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.Parameters.AddWithValue("@Typ", Typ)
-            Return Database.cSysnum(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.cSysnum(Database.Scalar(SQL, "@ID", ID, "@Typ", Typ) & "")
     End Function
 
     ''' <summary>Skladem v ostatnich skladech: MJ_FIFO karet tehoz produktu mimo sklad karty ID.</summary>

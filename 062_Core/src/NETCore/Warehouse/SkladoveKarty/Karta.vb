@@ -25,24 +25,11 @@ Public Class Karta
     End Property
 
     Private Shared Function Stav(ByVal IDKarta As Integer, ByVal Sloupec As String) As Double
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SKLAD_Karty WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", IDKarta)
-            Return Val(cm.ExecuteScalar & "")
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Val(Database.Scalar("SELECT " & Sloupec & " FROM SKLAD_Karty WHERE ID=@ID", "@ID", IDKarta) & "")
     End Function
 
     Private Shared Sub Nastavit(ByVal IDKarta As Integer, ByVal Sloupec As String, ByVal Value As Double)
-        Dim cm As New SqlCommand("UPDATE SKLAD_Karty SET " & Sloupec & "=@Value WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Value", Value)
-            cm.Parameters.AddWithValue("@ID", IDKarta)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE SKLAD_Karty SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", IDKarta)
     End Sub
 
     Private Shared iInterface As IxlezaInterface_Karta = Nothing
@@ -111,13 +98,7 @@ Public Class Karta
     End Function
 
     Private Shared Function Hodnota(ByVal SQL As String, ByVal ID As Integer) As Object
-        Dim cm As New SqlClient.SqlCommand(SQL, Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar(SQL, "@ID", ID)
     End Function
 
 

@@ -106,14 +106,7 @@ Public Class Skupina
     End Property
 
     Private Shared Function MinMaxHodnota(ByVal Sloupec As String, ByVal IDSkupina As Integer, ByVal IDSklad As Integer) As Object
-        Dim cm As New SqlCommand("SELECT " & Sloupec & " FROM SKLAD_Produkty_MinMax WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Skupina", IDSkupina)
-            cm.Parameters.AddWithValue("@Sklad", IDSklad)
-            Return cm.ExecuteScalar
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.Scalar("SELECT " & Sloupec & " FROM SKLAD_Produkty_MinMax WHERE ID_Skupina=@Skupina AND ID_Sklad=@Sklad", "@Skupina", IDSkupina, "@Sklad", IDSklad)
     End Function
 
     ''' <summary>Zapise sloupce Nastaveni radku skupiny a skladu v SKLAD_Produkty_MinMax; chybejici radek nejdriv zalozi.</summary>
