@@ -31,18 +31,8 @@ Public Class FrmPrintLibrary
     End Function
 
     Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
-        If h("Nazev") Is DBNull.Value Then
-            Ixleza.Controls.UI.MsgboxTranslated("Není zadán název tiskopisu.", MsgBoxStyle.Exclamation, Me.Text, "")
-            Return False
-        End If
-        If ID = 0 Then
-            Prikaz("INSERT INTO PRINT_Report (Nazev, ID_Skupina, SortIndex, Default_Printer, Copies) VALUES (@p0, @p1, @p2, @p3, @p4)",
-                   h("Nazev"), h("ID_Skupina"), h("SortIndex"), h("Default_Printer"), h("Copies"))
-        Else
-            Prikaz("UPDATE PRINT_Report SET Nazev=@p0, ID_Skupina=@p1, SortIndex=@p2, Default_Printer=@p3, Copies=@p4 WHERE ID=@p5",
-                   h("Nazev"), h("ID_Skupina"), h("SortIndex"), h("Default_Printer"), h("Copies"), ID)
-        End If
-        Return True
+        Return Zapis(ID, h, "Nazev", "Není zadán název tiskopisu.", "INSERT INTO PRINT_Report (Nazev, ID_Skupina, SortIndex, Default_Printer, Copies) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                     "UPDATE PRINT_Report SET Nazev=@p0, ID_Skupina=@p1, SortIndex=@p2, Default_Printer=@p3, Copies=@p4 WHERE ID=@p5", "Nazev", "ID_Skupina", "SortIndex", "Default_Printer", "Copies")
     End Function
 
     Protected Overrides Sub Odstranit(ByVal ID As Integer)

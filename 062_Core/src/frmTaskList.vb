@@ -27,18 +27,8 @@ Public Class frmTaskList
     End Function
 
     Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
-        If h("Popis") Is DBNull.Value Then
-            Ixleza.Controls.UI.MsgboxTranslated("Není zadán popis úlohy.", MsgBoxStyle.Exclamation, Me.Text, "")
-            Return False
-        End If
-        If ID = 0 Then
-            Prikaz("INSERT INTO GLOBAL_Tasks (ID_Sada, Popis, DenTydne, Den, Mesic, Hodina, Minuta, Active) VALUES (NULL, @p0, @p1, @p2, @p3, @p4, @p5, @p6)",
-                   h("Popis"), h("DenTydne"), h("Den"), h("Mesic"), h("Hodina"), h("Minuta"), h("Active"))
-        Else
-            Prikaz("UPDATE GLOBAL_Tasks SET Popis=@p0, DenTydne=@p1, Den=@p2, Mesic=@p3, Hodina=@p4, Minuta=@p5, Active=@p6 WHERE ID=@p7",
-                   h("Popis"), h("DenTydne"), h("Den"), h("Mesic"), h("Hodina"), h("Minuta"), h("Active"), ID)
-        End If
-        Return True
+        Return Zapis(ID, h, "Popis", "Není zadán popis úlohy.", "INSERT INTO GLOBAL_Tasks (ID_Sada, Popis, DenTydne, Den, Mesic, Hodina, Minuta, Active) VALUES (NULL, @p0, @p1, @p2, @p3, @p4, @p5, @p6)",
+                     "UPDATE GLOBAL_Tasks SET Popis=@p0, DenTydne=@p1, Den=@p2, Mesic=@p3, Hodina=@p4, Minuta=@p5, Active=@p6 WHERE ID=@p7", "Popis", "DenTydne", "Den", "Mesic", "Hodina", "Minuta", "Active")
     End Function
 
     Protected Overrides Sub Odstranit(ByVal ID As Integer)

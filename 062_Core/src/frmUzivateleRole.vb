@@ -27,16 +27,8 @@ Public Class frmUzivateleRole
     End Function
 
     Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
-        If h("Nazev") Is DBNull.Value Then
-            Ixleza.Controls.UI.MsgboxTranslated("Není zadán název role.", MsgBoxStyle.Exclamation, Me.Text, "")
-            Return False
-        End If
-        If ID = 0 Then
-            Prikaz("INSERT INTO UZIVATELE_Role (Nazev, Popis) VALUES (@p0, @p1)", h("Nazev"), h("Popis"))
-        Else
-            Prikaz("UPDATE UZIVATELE_Role SET Nazev=@p0, Popis=@p1 WHERE ID=@p2", h("Nazev"), h("Popis"), ID)
-        End If
-        Return True
+        Return Zapis(ID, h, "Nazev", "Není zadán název role.", "INSERT INTO UZIVATELE_Role (Nazev, Popis) VALUES (@p0, @p1)",
+                     "UPDATE UZIVATELE_Role SET Nazev=@p0, Popis=@p1 WHERE ID=@p2", "Nazev", "Popis")
     End Function
 
     Protected Overrides Sub Odstranit(ByVal ID As Integer)

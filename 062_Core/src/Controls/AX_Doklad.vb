@@ -148,18 +148,21 @@ Public Class AX_Doklad
 
     ''' <summary>Nabidne doklady partnera IDKontakt (vsechny, je-li -1), od nejnovejsiho.</summary>
     Private Sub BtnGet_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnGet.Click
-        Dim cm As New SqlCommand("SELECT ID, Cislo_Dokladu, Datum FROM DOKLADY WHERE @IDKontakt=-1 OR ID_Kontakt=@IDKontakt ORDER BY Datum DESC", NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@IDKontakt", IDKontakt)
-        Dim tbl As New DataTable
-        Try
-            tbl.Load(cm.ExecuteReader)
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
+        Dim ID As Integer = VyberRadek("Výběr dokladu", 420, NETCore.Database.Tabulka("SELECT ID, Cislo_Dokladu, Datum FROM DOKLADY WHERE @IDKontakt=-1 OR ID_Kontakt=@IDKontakt ORDER BY Datum DESC", "@IDKontakt", IDKontakt))
+        If ID = -1 Then Return
+        IDDoklad = ID
+        RaiseEvent SelectDoklad(iIDDoklad)
+    End Sub
+
+    ''' <summary>
+    ''' Modalni okno Titulek (prelozeny) sirky Sirka s radky tabulky; vraci ID (sloupec ID) radku vybraneho
+    ''' tlacitkem OK, jinak -1. Vyber dokladu, obchodniho pripadu i polozky objednavky.
+    ''' </summary>
+    Friend Shared Function VyberRadek(ByVal Titulek As String, ByVal Sirka As Integer, ByVal tbl As DataTable) As Integer
         Using frm As New Form, grd As New DataGridView, btnOK As New Button
-            frm.Text = Ixleza.Controls.TSaver.TranslateObject("Výběr dokladu")
+            frm.Text = Ixleza.Controls.TSaver.TranslateObject(Titulek)
             frm.StartPosition = FormStartPosition.CenterParent
-            frm.ClientSize = New Size(420, 300)
+            frm.ClientSize = New Size(Sirka, 300)
             grd.Dock = DockStyle.Fill
             grd.ReadOnly = True
             grd.SelectionMode = DataGridViewSelectionMode.FullRowSelect
@@ -171,12 +174,10 @@ Public Class AX_Doklad
             frm.Controls.Add(grd)
             frm.Controls.Add(btnOK)
             frm.AcceptButton = btnOK
-            If frm.ShowDialog() = DialogResult.OK AndAlso grd.CurrentRow IsNot Nothing Then
-                IDDoklad = CInt(grd.CurrentRow.Cells("ID").Value)
-                RaiseEvent SelectDoklad(iIDDoklad)
-            End If
+            If frm.ShowDialog() = DialogResult.OK AndAlso grd.CurrentRow IsNot Nothing Then Return CInt(grd.CurrentRow.Cells("ID").Value)
+            Return -1
         End Using
-    End Sub
+    End Function
 
     ''' <summary>Nabidne doklady k vyberu jako tlacitko vybrat.</summary>
     Public Sub GetDoklad()

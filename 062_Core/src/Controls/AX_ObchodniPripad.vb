@@ -107,34 +107,10 @@ Public Class AX_ObchodniPripad
 
     ''' <summary>Nabidne pripady partnera IDKontakt (vsechny, je-li -1).</summary>
     Private Sub BtnGet_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnGet.Click
-        Dim cm As New SqlCommand("SELECT ID, Cislo, Datum FROM PRIPADY WHERE @IDKontakt=-1 OR ID_Kontakt=@IDKontakt ORDER BY Datum DESC", NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@IDKontakt", IDKontakt)
-        Dim tbl As New DataTable
-        Try
-            tbl.Load(cm.ExecuteReader)
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
-        Using frm As New Form, grd As New DataGridView, btnOK As New Button
-            frm.Text = Ixleza.Controls.TSaver.TranslateObject("Výběr obchodního případu")
-            frm.StartPosition = FormStartPosition.CenterParent
-            frm.ClientSize = New Size(420, 300)
-            grd.Dock = DockStyle.Fill
-            grd.ReadOnly = True
-            grd.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-            grd.MultiSelect = False
-            grd.DataSource = tbl
-            btnOK.Text = "OK"
-            btnOK.Dock = DockStyle.Bottom
-            btnOK.DialogResult = DialogResult.OK
-            frm.Controls.Add(grd)
-            frm.Controls.Add(btnOK)
-            frm.AcceptButton = btnOK
-            If frm.ShowDialog() = DialogResult.OK AndAlso grd.CurrentRow IsNot Nothing Then
-                IDPripad = CInt(grd.CurrentRow.Cells("ID").Value)
-                RaiseEvent SelectPripad(iIDPripad)
-            End If
-        End Using
+        Dim ID As Integer = AX_Doklad.VyberRadek("Výběr obchodního případu", 420, NETCore.Database.Tabulka("SELECT ID, Cislo, Datum FROM PRIPADY WHERE @IDKontakt=-1 OR ID_Kontakt=@IDKontakt ORDER BY Datum DESC", "@IDKontakt", IDKontakt))
+        If ID = -1 Then Return
+        IDPripad = ID
+        RaiseEvent SelectPripad(iIDPripad)
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClear.Click

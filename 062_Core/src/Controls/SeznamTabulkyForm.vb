@@ -156,6 +156,21 @@ Public MustInherit Class SeznamTabulkyForm
         Nacist()
     End Sub
 
+    ''' <summary>
+    ''' Zapis zaznamu z editoru (Ulozit): bez hodnoty pole Povinne ukaze Zprava a vrati False; jinak provede
+    ''' Vlozit (ID 0) nebo Zmenit s hodnotami poli Sloupce jako @p0, @p1 ... (Zmenit ma za nimi ID).
+    ''' </summary>
+    Protected Function Zapis(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object), ByVal Povinne As String, ByVal Zprava As String, ByVal Vlozit As String, ByVal Zmenit As String, ByVal ParamArray Sloupce() As String) As Boolean
+        If h(Povinne) Is DBNull.Value Then
+            Ixleza.Controls.UI.MsgboxTranslated(Zprava, MsgBoxStyle.Exclamation, Me.Text, "")
+            Return False
+        End If
+        Dim Hodnoty As List(Of Object) = Sloupce.Select(Function(c) h(c)).ToList
+        If ID <> 0 Then Hodnoty.Add(ID)
+        Prikaz(If(ID = 0, Vlozit, Zmenit), Hodnoty.ToArray)
+        Return True
+    End Function
+
     ''' <summary>Provede prikaz s parametry @p0, @p1 ... a vrati prvni hodnotu vysledku.</summary>
     Protected Shared Function Prikaz(ByVal Sql As String, ParamArray Hodnoty() As Object) As Object
         Return NETCore.Database.Scalar(Sql, NETCore.Database.Poradi("@p", Hodnoty))

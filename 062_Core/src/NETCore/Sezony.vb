@@ -38,16 +38,8 @@ Public Class frmSezony
     End Function
 
     Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
-        If h("Name") Is DBNull.Value Then
-            Ixleza.Controls.UI.MsgboxTranslated("Není zadán název.", MsgBoxStyle.Exclamation, Me.Text, "")
-            Return False
-        End If
-        If ID = 0 Then
-            Prikaz("INSERT INTO GLOBAL_CIS_Seasons (Name, FromDay, FromMonth, ToDay, ToMonth) VALUES (@p0, @p1, @p2, @p3, @p4)", h("Name"), h("FromDay"), h("FromMonth"), h("ToDay"), h("ToMonth"))
-        Else
-            Prikaz("UPDATE GLOBAL_CIS_Seasons SET Name=@p0, FromDay=@p1, FromMonth=@p2, ToDay=@p3, ToMonth=@p4 WHERE ID=@p5", h("Name"), h("FromDay"), h("FromMonth"), h("ToDay"), h("ToMonth"), ID)
-        End If
-        Return True
+        Return Zapis(ID, h, "Name", "Není zadán název.", "INSERT INTO GLOBAL_CIS_Seasons (Name, FromDay, FromMonth, ToDay, ToMonth) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                     "UPDATE GLOBAL_CIS_Seasons SET Name=@p0, FromDay=@p1, FromMonth=@p2, ToDay=@p3, ToMonth=@p4 WHERE ID=@p5", "Name", "FromDay", "FromMonth", "ToDay", "ToMonth")
     End Function
 
     Protected Overrides Sub Odstranit(ByVal ID As Integer)

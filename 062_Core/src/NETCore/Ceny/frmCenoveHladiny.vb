@@ -28,16 +28,8 @@ Public Class frmCenoveHladiny
     End Function
 
     Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
-        If h("Nazev") Is DBNull.Value Then
-            Ixleza.Controls.UI.MsgboxTranslated("Není zadán název.", MsgBoxStyle.Exclamation, Me.Text, "")
-            Return False
-        End If
-        If ID = 0 Then
-            Prikaz("INSERT INTO GLOBAL_CenoveHladiny (Nazev, SlevaProcenta, Referencni) VALUES (@p0, @p1, @p2)", h("Nazev"), h("SlevaProcenta"), h("Referencni"))
-        Else
-            Prikaz("UPDATE GLOBAL_CenoveHladiny SET Nazev=@p0, SlevaProcenta=@p1, Referencni=@p2 WHERE ID=@p3", h("Nazev"), h("SlevaProcenta"), h("Referencni"), ID)
-        End If
-        Return True
+        Return Zapis(ID, h, "Nazev", "Není zadán název.", "INSERT INTO GLOBAL_CenoveHladiny (Nazev, SlevaProcenta, Referencni) VALUES (@p0, @p1, @p2)",
+                     "UPDATE GLOBAL_CenoveHladiny SET Nazev=@p0, SlevaProcenta=@p1, Referencni=@p2 WHERE ID=@p3", "Nazev", "SlevaProcenta", "Referencni")
     End Function
 
     Protected Overrides Sub Odstranit(ByVal ID As Integer)

@@ -25,16 +25,8 @@ Public Class frmCenoveOblasti
     End Function
 
     Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
-        If h("Nazev") Is DBNull.Value Then
-            Ixleza.Controls.UI.MsgboxTranslated("Není zadán název.", MsgBoxStyle.Exclamation, Me.Text, "")
-            Return False
-        End If
-        If ID = 0 Then
-            Prikaz("INSERT INTO GLOBAL_PriceAreas (Nazev) VALUES (@p0)", h("Nazev"))
-        Else
-            Prikaz("UPDATE GLOBAL_PriceAreas SET Nazev=@p0 WHERE ID=@p1", h("Nazev"), ID)
-        End If
-        Return True
+        Return Zapis(ID, h, "Nazev", "Není zadán název.", "INSERT INTO GLOBAL_PriceAreas (Nazev) VALUES (@p0)",
+                     "UPDATE GLOBAL_PriceAreas SET Nazev=@p0 WHERE ID=@p1", "Nazev")
     End Function
 
     Protected Overrides Sub Odstranit(ByVal ID As Integer)

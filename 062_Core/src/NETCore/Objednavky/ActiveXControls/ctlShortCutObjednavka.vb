@@ -111,36 +111,10 @@ Public Class ctlShortCutObjednavka
     End Sub
 
     Private Sub BtnGet_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnGet.Click
-        Dim cm As New SqlCommand("SELECT p.ID, o.Cislo_Objednavky, o.Datum, p.Produkt_Text, p.Mnozstvi FROM OBJEDNAVKY_Polozky p INNER JOIN OBJEDNAVKY o ON o.ID=p.ID_Objednavka " &
-                                 "WHERE o.ID_Typ=@Typ AND (@IDProdukt=-1 OR p.ID_Produkt=@IDProdukt) AND (@IDOdberatel=-1 OR o.ID_Kontakt=@IDOdberatel) AND isnull(o.Je_Vyrizeno,0)=0 ORDER BY o.Datum DESC", NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@Typ", CInt(IDTypSeznamu))
-        cm.Parameters.AddWithValue("@IDProdukt", IDProdukt)
-        cm.Parameters.AddWithValue("@IDOdberatel", IDOdberatel)
-        Dim tbl As New DataTable
-        Try
-            tbl.Load(cm.ExecuteReader)
-        Finally
-            NETCore.Database.Close(cm)
-        End Try
-        Using frm As New Form, grd As New DataGridView, btnOK As New Button
-            frm.Text = Ixleza.Controls.TSaver.TranslateObject("Výběr položky objednávky")
-            frm.StartPosition = FormStartPosition.CenterParent
-            frm.ClientSize = New Size(520, 300)
-            grd.Dock = DockStyle.Fill
-            grd.ReadOnly = True
-            grd.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-            grd.MultiSelect = False
-            grd.DataSource = tbl
-            btnOK.Text = "OK"
-            btnOK.Dock = DockStyle.Bottom
-            btnOK.DialogResult = DialogResult.OK
-            frm.Controls.Add(grd)
-            frm.Controls.Add(btnOK)
-            frm.AcceptButton = btnOK
-            If frm.ShowDialog() = DialogResult.OK AndAlso grd.CurrentRow IsNot Nothing Then
-                IDPolozka = CInt(grd.CurrentRow.Cells("ID").Value)
-            End If
-        End Using
+        Dim ID As Integer = AX_Doklad.VyberRadek("Výběr položky objednávky", 520, NETCore.Database.Tabulka("SELECT p.ID, o.Cislo_Objednavky, o.Datum, p.Produkt_Text, p.Mnozstvi FROM OBJEDNAVKY_Polozky p INNER JOIN OBJEDNAVKY o ON o.ID=p.ID_Objednavka " &
+                                 "WHERE o.ID_Typ=@Typ AND (@IDProdukt=-1 OR p.ID_Produkt=@IDProdukt) AND (@IDOdberatel=-1 OR o.ID_Kontakt=@IDOdberatel) AND isnull(o.Je_Vyrizeno,0)=0 ORDER BY o.Datum DESC",
+                                                 "@Typ", CInt(IDTypSeznamu), "@IDProdukt", IDProdukt, "@IDOdberatel", IDOdberatel))
+        If ID <> -1 Then IDPolozka = ID
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClear.Click

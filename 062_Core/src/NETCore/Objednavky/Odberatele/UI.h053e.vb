@@ -49,15 +49,8 @@ Public Class frmOrderWorkStates
     End Function
 
     Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
-        If h("Nazev") Is DBNull.Value Then
-            Ixleza.Controls.UI.MsgboxTranslated("Není zadán název.", MsgBoxStyle.Exclamation, Me.Text, "")
-            Return False
-        End If
-        If ID = 0 Then
-            Prikaz("INSERT INTO OBJEDNAVKY_CIS_StavyZpracovani (Nazev) VALUES (@p0)", h("Nazev"))
-        Else
-            Prikaz("UPDATE OBJEDNAVKY_CIS_StavyZpracovani SET Nazev=@p0 WHERE ID=@p1", h("Nazev"), ID)
-        End If
+        If Not Zapis(ID, h, "Nazev", "Není zadán název.", "INSERT INTO OBJEDNAVKY_CIS_StavyZpracovani (Nazev) VALUES (@p0)",
+                     "UPDATE OBJEDNAVKY_CIS_StavyZpracovani SET Nazev=@p0 WHERE ID=@p1", "Nazev") Then Return False
         Zmeneno = True
         Return True
     End Function

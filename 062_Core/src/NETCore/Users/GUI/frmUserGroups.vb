@@ -31,16 +31,8 @@ Public Class frmUserGroups
     End Function
 
     Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
-        If h("Nazev") Is DBNull.Value Then
-            Ixleza.Controls.UI.MsgboxTranslated("Není zadán název skupiny.", MsgBoxStyle.Exclamation, Me.Text, "")
-            Return False
-        End If
-        If ID = 0 Then
-            Prikaz("INSERT INTO UZIVATELE_Ucty (ID_Uzivatel, Login, Je_Supervisor, BlockedModules) VALUES (NULL, @p0, @p1, N'')", h("Nazev"), h("Je_Supervisor"))
-        Else
-            Prikaz("UPDATE UZIVATELE_Ucty SET Login=@p0, Je_Supervisor=@p1 WHERE ID=@p2 AND ID_Uzivatel IS NULL", h("Nazev"), h("Je_Supervisor"), ID)
-        End If
-        Return True
+        Return Zapis(ID, h, "Nazev", "Není zadán název skupiny.", "INSERT INTO UZIVATELE_Ucty (ID_Uzivatel, Login, Je_Supervisor, BlockedModules) VALUES (NULL, @p0, @p1, N'')",
+                     "UPDATE UZIVATELE_Ucty SET Login=@p0, Je_Supervisor=@p1 WHERE ID=@p2 AND ID_Uzivatel IS NULL", "Nazev", "Je_Supervisor")
     End Function
 
     Protected Overrides Sub Odstranit(ByVal ID As Integer)
