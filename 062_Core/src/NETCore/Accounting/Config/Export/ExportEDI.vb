@@ -4,22 +4,12 @@ Namespace NETCore.Accounting.Config.Export
 
     ''' <summary>Nastavení exportu dokladů do jednoho účetního systému.</summary>
     Public Class ExportEDI
-        Inherits Core.NETCore.Common.Export.Config.ConfigurationEDI
-
-        <Category("Export"), DisplayName("Adresář exportu")>
-        Public Property ExportDir As String
-            Get
-                Return GetItem("ExportDir", System.IO.Path.GetTempPath)
-            End Get
-            Set(value As String)
-                SetItem("ExportDir", value)
-            End Set
-        End Property
+        Inherits Core.NETCore.Common.Export.Config.ConfigurationExport
 
         <Category("Export"), DisplayName("Formát")>
         Public Property ExportFormat As EXPORT_FORMAT
             Get
-                Return CType(Val(GetItem("ExportFormat", "0")), EXPORT_FORMAT)
+                Return CType(GetNumber("ExportFormat"), EXPORT_FORMAT)
             End Get
             Set(value As EXPORT_FORMAT)
                 SetItem("ExportFormat", CInt(value))
@@ -29,7 +19,7 @@ Namespace NETCore.Accounting.Config.Export
         <Category("Export"), DisplayName("Exportovat kontakty")>
         Public Property ExportContacts As EXPORT_CONTACTS
             Get
-                Return CType(Val(GetItem("ExportContacts", "0")), EXPORT_CONTACTS)
+                Return CType(GetNumber("ExportContacts"), EXPORT_CONTACTS)
             End Get
             Set(value As EXPORT_CONTACTS)
                 SetItem("ExportContacts", CInt(value))

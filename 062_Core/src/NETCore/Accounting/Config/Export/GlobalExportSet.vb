@@ -6,7 +6,7 @@ Namespace NETCore.Accounting.Config.Export
 
         Public Property SelectedAccounting As Integer
             Get
-                Return CInt(Val(GetItem("SelectedAccounting", "0")))
+                Return GetNumber("SelectedAccounting")
             End Get
             Set(value As Integer)
                 SetItem("SelectedAccounting", value)
@@ -15,7 +15,7 @@ Namespace NETCore.Accounting.Config.Export
 
         Public Property DocType As Integer
             Get
-                Return CInt(Val(GetItem("DocType", "0")))
+                Return GetNumber("DocType")
             End Get
             Set(value As Integer)
                 SetItem("DocType", value)
@@ -24,7 +24,7 @@ Namespace NETCore.Accounting.Config.Export
 
         Public Property ForeignType As Integer
             Get
-                Return CInt(Val(GetItem("ForeignType", "0")))
+                Return GetNumber("ForeignType")
             End Get
             Set(value As Integer)
                 SetItem("ForeignType", value)
@@ -33,7 +33,7 @@ Namespace NETCore.Accounting.Config.Export
 
         Public Property SelectedCentre As Integer
             Get
-                Return CInt(Val(GetItem("SelectedCentre", "0")))
+                Return GetNumber("SelectedCentre")
             End Get
             Set(value As Integer)
                 SetItem("SelectedCentre", value)

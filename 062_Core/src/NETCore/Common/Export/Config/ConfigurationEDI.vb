@@ -73,6 +73,27 @@ Namespace NETCore.Common.Export.Config
             SetValue(Prefix & "." & Name, CStr(Value))
         End Sub
 
+        ''' <summary>Cislo ulozene pod jmenem Name (bez hodnoty DefaultValue).</summary>
+        Protected Function GetNumber(ByVal Name As String, Optional ByVal DefaultValue As Integer = 0) As Integer
+            Return CInt(Val(GetItem(Name, CStr(DefaultValue))))
+        End Function
+
+    End Class
+
+    ''' <summary>Nastaveni jednoho exportu (ucetni system, cenik partnera): adresar, kam se exportuje.</summary>
+    Public Class ConfigurationExport
+        Inherits ConfigurationEDI
+
+        <ComponentModel.Category("Export"), ComponentModel.DisplayName("Adresář exportu")>
+        Public Property ExportDir As String
+            Get
+                Return GetItem("ExportDir", Path.GetTempPath)
+            End Get
+            Set(value As String)
+                SetItem("ExportDir", value)
+            End Set
+        End Property
+
     End Class
 
 End Namespace

@@ -4,25 +4,15 @@ Namespace NETCore.Partneri.Config.Export
 
     ''' <summary>Nastavení exportu ceníku/skladu pro partnera.</summary>
     Public Class ExportEDI
-        Inherits Core.NETCore.Common.Export.Config.ConfigurationEDI
+        Inherits Core.NETCore.Common.Export.Config.ConfigurationExport
 
         <Category("Export"), DisplayName("Formát")>
         Public Property ExportFormat As EXPORT_FORMAT
             Get
-                Return CType(Val(GetItem("ExportFormat", "0")), EXPORT_FORMAT)
+                Return CType(GetNumber("ExportFormat"), EXPORT_FORMAT)
             End Get
             Set(value As EXPORT_FORMAT)
                 SetItem("ExportFormat", CInt(value))
-            End Set
-        End Property
-
-        <Category("Export"), DisplayName("Adresář exportu")>
-        Public Property ExportDir As String
-            Get
-                Return GetItem("ExportDir", System.IO.Path.GetTempPath)
-            End Get
-            Set(value As String)
-                SetItem("ExportDir", value)
             End Set
         End Property
 

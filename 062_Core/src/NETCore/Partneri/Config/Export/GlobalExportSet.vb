@@ -6,7 +6,7 @@ Namespace NETCore.Partneri.Config.Export
 
         Public Property SelectedDocType As Integer
             Get
-                Return CInt(Val(GetItem("SelectedDocType", "1")))
+                Return GetNumber("SelectedDocType", 1)
             End Get
             Set(value As Integer)
                 SetItem("SelectedDocType", value)
@@ -15,7 +15,7 @@ Namespace NETCore.Partneri.Config.Export
 
         Public Property SelectedPartnerID As Integer
             Get
-                Return CInt(Val(GetItem("SelectedPartnerID", "0")))
+                Return GetNumber("SelectedPartnerID")
             End Get
             Set(value As Integer)
                 SetItem("SelectedPartnerID", value)
