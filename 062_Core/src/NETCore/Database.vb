@@ -69,6 +69,20 @@ Public Class Database
         End Try
     End Function
 
+    ''' <summary>Hodnota dotazu Sql (viz Scalar); NULL je Nothing.</summary>
+    Public Shared Function Hodnota(ByVal Sql As String, ByVal ParamArray Parametry() As Object) As Object
+        Dim v As Object = Scalar(Sql, Parametry)
+        If IsDBNull(v) Then Return Nothing
+        Return v
+    End Function
+
+    ''' <summary>ID (cele cislo) z dotazu Sql (viz Scalar); -1, kdyz dotaz nic nevrati nebo vrati NULL.</summary>
+    Public Shared Function ScalarID(ByVal Sql As String, ByVal ParamArray Parametry() As Object) As Integer
+        Dim v As Object = Scalar(Sql, Parametry)
+        If v Is Nothing OrElse IsDBNull(v) Then Return -1
+        Return CInt(v)
+    End Function
+
     ''' <summary>Provede prikaz Sql s parametry (viz Prikaz), vraci pocet dotcenych radku; prikaz se zavre.</summary>
     Public Shared Function Execute(ByVal Sql As String, ByVal ParamArray Parametry() As Object) As Integer
         Dim cm As SqlCommand = Prikaz(Sql, Parametry)

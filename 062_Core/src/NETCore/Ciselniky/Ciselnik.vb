@@ -54,9 +54,7 @@ Public Class Ciselnik
             Case Core.Enums.MetodaHledani.Konci : Vzor = "%" & Text
             Case Else : Vzor = "%" & Text & "%"
         End Select
-        Dim v As Object = Database.Scalar("SELECT min(ID) FROM a_Ciselnik with (nolock) WHERE CiselnikID=@ID AND Val_" & CInt(Sloupec) & " LIKE @Vzor", "@ID", IDCiselnik, "@Vzor", Vzor)
-        If v Is Nothing OrElse IsDBNull(v) Then Return -1
-        Return CInt(v)
+        Return Database.ScalarID("SELECT min(ID) FROM a_Ciselnik with (nolock) WHERE CiselnikID=@ID AND Val_" & CInt(Sloupec) & " LIKE @Vzor", "@ID", IDCiselnik, "@Vzor", Vzor)
     End Function
 
     ''' <summary>Ciselniky, jak je plni editor pohledavky mimo system (052): meny.</summary>

@@ -58,8 +58,7 @@ Public Class Doprava
     ''' te formy uhrady, jinak doprava sluzby bez formy uhrady; -1 zadna.
     ''' </summary>
     Public Shared Function DopravakDopravniSluzbe(ByVal IDSkupina As Integer, ByVal IDFormaUhrady As Integer) As Integer
-        Dim v As Object = Database.Scalar("SELECT TOP 1 ID FROM DOPRAVA_CIS_SeznamDoprav WHERE SkupinaID=@S AND (ID_FormaUhrady=@F OR ID_FormaUhrady IS NULL) ORDER BY CASE WHEN ID_FormaUhrady=@F THEN 0 ELSE 1 END, ID", "@S", IDSkupina, "@F", IDFormaUhrady)
-        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
+        Return Database.ScalarID("SELECT TOP 1 ID FROM DOPRAVA_CIS_SeznamDoprav WHERE SkupinaID=@S AND (ID_FormaUhrady=@F OR ID_FormaUhrady IS NULL) ORDER BY CASE WHEN ID_FormaUhrady=@F THEN 0 ELSE 1 END, ID", "@S", IDSkupina, "@F", IDFormaUhrady)
     End Function
 
 End Class

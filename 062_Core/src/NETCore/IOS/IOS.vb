@@ -150,8 +150,7 @@ Public Class IOS
 
     ''' <summary>Skupina produktu s kodem Kod a znackou vyrobce IDVyrobce; -1, kdyz neni.</summary>
     Private Shared Function Skupina(ByVal Kod As String, ByVal IDVyrobce As Integer) As Integer
-        Dim v As Object = Database.Scalar("SELECT min(P.ID) FROM SKLAD_Produkty P JOIN TECDOC_Brands B ON B.Name=P.TecDoc_BrandName WHERE B.TecDoc_ID=@Vyrobce AND P.Kod_Zbozi=@Kod AND isnull(P.ID_Parent,0)<=0", "@Vyrobce", IDVyrobce, "@Kod", Kod)
-        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
+        Return Database.ScalarID("SELECT min(P.ID) FROM SKLAD_Produkty P JOIN TECDOC_Brands B ON B.Name=P.TecDoc_BrandName WHERE B.TecDoc_ID=@Vyrobce AND P.Kod_Zbozi=@Kod AND isnull(P.ID_Parent,0)<=0", "@Vyrobce", IDVyrobce, "@Kod", Kod)
     End Function
 
     Private Shared Function Nacti(ByVal Sql As String, ByVal IDDodavatel As Integer) As List(Of Pravidlo)

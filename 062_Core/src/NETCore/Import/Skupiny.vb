@@ -24,8 +24,7 @@ Partial Public Class Skupiny
     ''' <summary>ID nazvu (SKLAD_CIS_Nazvy) s textem Nazev; -1 kdyz neni.</summary>
     Friend Shared Function IDNazvu(ByVal Nazev As String) As Integer
         If Trim(Nazev & "") = "" Then Return -1
-        Dim o As Object = Database.Scalar("SELECT MIN(ID) FROM SKLAD_CIS_Nazvy WHERE Nazev=@Nazev", "@Nazev", Trim(Nazev))
-        Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+        Return Database.ScalarID("SELECT MIN(ID) FROM SKLAD_CIS_Nazvy WHERE Nazev=@Nazev", "@Nazev", Trim(Nazev))
     End Function
 
     ''' <summary>Zalozi karty skupin radku relace, ktere jeste neexistuji; JakoNove je oznaci jako novinky.</summary>

@@ -7,8 +7,7 @@ Public Class Import
 
     ''' <summary>Druh kontaktu (a_Ciselnik) podle kodu ve Val_2 ciselniku druhu kontaktu; -1, kdyz neni.</summary>
     Private Shared Function TypKontaktu(ByVal Kod As String) As Integer
-        Dim v As Object = Database.Scalar("SELECT TOP 1 ID FROM a_Ciselnik WHERE CiselnikID=@Ciselnik AND Val_2=@Kod", "@Ciselnik", CiselnikDruhuKontaktu, "@Kod", Kod)
-        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
+        Return Database.ScalarID("SELECT TOP 1 ID FROM a_Ciselnik WHERE CiselnikID=@Ciselnik AND Val_2=@Kod", "@Ciselnik", CiselnikDruhuKontaktu, "@Kod", Kod)
     End Function
 
     ''' <summary>Ciselnik druhu kontaktu (telefon, e-mail ...).</summary>

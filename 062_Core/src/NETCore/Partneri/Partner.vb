@@ -173,9 +173,7 @@ Public Class Partner
 #Region "Nastaveni partnera (sloupce SYSTEM_Kontakty)"
     ''' <summary>Hodnota sloupce Sloupec partnera ID (Nothing, kdyz partner neni nebo hodnota chybi).</summary>
     Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
-        Dim v As Object = Database.Scalar("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID)
-        If IsDBNull(v) Then Return Nothing
-        Return v
+        Return Database.Hodnota("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID)
     End Function
 
     ''' <summary>Zapise hodnotu do sloupce Sloupec partnera ID.</summary>

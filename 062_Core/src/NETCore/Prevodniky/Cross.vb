@@ -17,9 +17,7 @@ Public Class Cross
     End Property
 
     Private Shared Function Scalar(ByVal Sql As String, ByVal ParamArray Values() As Object) As Object
-        Dim o As Object = Database.Scalar(Sql, Database.Poradi("@p", Values))
-        If IsDBNull(o) Then Return Nothing
-        Return o
+        Return Database.Hodnota(Sql, Database.Poradi("@p", Values))
     End Function
 
     ''' <summary>

@@ -3,8 +3,7 @@ Namespace NETCore.PriceLevels
 Public Class PriceLevel
 
     Friend Shared Function Hodnota(ByVal Sql As String, ByVal ID As Integer) As Object
-        Dim v As Object = Database.Scalar(Sql, "@ID", ID)
-        Return If(IsDBNull(v), Nothing, v)
+        Return Database.Hodnota(Sql, "@ID", ID)
     End Function
 
     Public Shared Function Name(ByVal ID As Integer) As String

@@ -21,8 +21,7 @@ Public Class Skupina
     ''' </summary>
     Public Shared Property IDNazev(ByVal IDSkupina As Integer) As Integer
         Get
-            Dim o As Object = Database.Scalar("SELECT isnull(ID_Nazev,-1) FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDSkupina)
-            Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+            Return Database.ScalarID("SELECT isnull(ID_Nazev,-1) FROM SKLAD_Produkty WHERE ID=@ID", "@ID", IDSkupina)
         End Get
         Set(ByVal value As Integer)
             Database.Execute("UPDATE SKLAD_Produkty SET ID_Nazev=@Nazev WHERE ID=@ID", "@Nazev", value, "@ID", IDSkupina)
@@ -51,9 +50,7 @@ Public Class Skupina
     ''' ID skupiny podle kodu zbozi a znacky (TecDoc_BrandName), nebo -1.
     ''' </summary>
     Public Shared Function GetID(ByVal KodSkupiny As String, ByVal Znacka As String) As Integer
-        Dim o As Object = Database.Scalar("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod AND isnull(TecDoc_BrandName,'')=@Znacka ORDER BY ID", "@Kod", Trim(KodSkupiny & ""), "@Znacka", Trim(Znacka & ""))
-        If o Is Nothing OrElse IsDBNull(o) Then Return -1
-        Return CInt(o)
+        Return Database.ScalarID("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod AND isnull(TecDoc_BrandName,'')=@Znacka ORDER BY ID", "@Kod", Trim(KodSkupiny & ""), "@Znacka", Trim(Znacka & ""))
     End Function
 
     ''' <summary>Kod skupiny v katalogu TecDoc (SKLAD_Produkty.TecDoc_Kod_Pair).</summary>
@@ -106,9 +103,7 @@ Public Class Skupina
 
     ''' <summary>ID skupiny s kodem a znackou mimo skupinu BezIDSkupiny; -1 kdyz neni.</summary>
     Public Shared Function GetID(ByVal KodSkupiny As String, ByVal Znacka As String, ByVal BezIDSkupiny As Integer) As Integer
-        Dim o As Object = Database.Scalar("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod AND isnull(TecDoc_BrandName,'')=@Znacka AND ID<>@ID ORDER BY ID", "@Kod", Trim(KodSkupiny & ""), "@Znacka", Trim(Znacka & ""), "@ID", BezIDSkupiny)
-        If o Is Nothing OrElse IsDBNull(o) Then Return -1
-        Return CInt(o)
+        Return Database.ScalarID("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod AND isnull(TecDoc_BrandName,'')=@Znacka AND ID<>@ID ORDER BY ID", "@Kod", Trim(KodSkupiny & ""), "@Znacka", Trim(Znacka & ""), "@ID", BezIDSkupiny)
     End Function
 
     ''' <summary>Datum vzniku skupiny (SKLAD_Produkty.DatumVzniku).</summary>

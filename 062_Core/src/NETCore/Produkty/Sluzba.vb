@@ -8,9 +8,7 @@ Public Class Sluzba
 
     ''' <summary>ID karty sluzby s kodem Kod (krome BezIDSluzby), nebo -1.</summary>
     Public Shared Function GetID(ByVal Kod As String, ByVal BezIDSluzby As Integer) As Integer
-        Dim o As Object = Database.Scalar("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE isnull(Je_Sluzba,0)=1 AND Kod_Zbozi=@Kod AND ID<>@Bez ORDER BY ID", "@Kod", Trim(Kod & ""), "@Bez", BezIDSluzby)
-        If o Is Nothing OrElse IsDBNull(o) Then Return -1
-        Return CInt(o)
+        Return Database.ScalarID("SELECT TOP 1 ID FROM SKLAD_Produkty WHERE isnull(Je_Sluzba,0)=1 AND Kod_Zbozi=@Kod AND ID<>@Bez ORDER BY ID", "@Kod", Trim(Kod & ""), "@Bez", BezIDSluzby)
     End Function
 
     ''' <summary>Zalozi kartu sluzby s kodem, nazvem a popisem; vraci jeji ID.</summary>

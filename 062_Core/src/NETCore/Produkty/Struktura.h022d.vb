@@ -10,8 +10,7 @@ Partial Public Class Struktura
 
     ''' <summary>Sortiment, do ktereho patri nazev IDNazev (SKLAD_CIS_Nazvy.ID_Sortiment); bez nej -1.</summary>
     Public Shared Function IDSortiment(ByVal IDNazev As Integer) As Integer
-        Dim o As Object = Database.Scalar("SELECT isnull(ID_Sortiment,-1) FROM SKLAD_CIS_Nazvy WHERE ID=@ID", "@ID", IDNazev)
-        Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+        Return Database.ScalarID("SELECT isnull(ID_Sortiment,-1) FROM SKLAD_CIS_Nazvy WHERE ID=@ID", "@ID", IDNazev)
     End Function
 
 End Class

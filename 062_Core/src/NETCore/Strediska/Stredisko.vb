@@ -33,9 +33,7 @@ Public Class Stredisko
 
     ''' <summary>Sklad, na ktery stredisko prijima reklamovane zbozi (PROVOZOVNY_CIS_Strediska.ID_SkladReklamace); -1 zadny.</summary>
     Public Shared Function IDSkladReklamace(ByVal IDStredisko As Integer) As Integer
-        Dim v As Object = Database.Scalar("SELECT isnull(ID_SkladReklamace,-1) FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", "@ID", IDStredisko)
-        If v Is Nothing OrElse IsDBNull(v) Then Return -1
-        Return CInt(v)
+        Return Database.ScalarID("SELECT isnull(ID_SkladReklamace,-1) FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", "@ID", IDStredisko)
     End Function
 
     ''' <summary>Sklad vraceneho zbozi strediska (ID_SkladVraceneZbozi); -1 zadny.</summary>
@@ -49,9 +47,7 @@ Public Class Stredisko
     End Function
 
     Private Shared Function SkladStrediska(ByVal Sloupec As String, ByVal IDStredisko As Integer) As Integer
-        Dim v As Object = Database.Scalar("SELECT isnull(" & Sloupec & ",-1) FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", "@ID", IDStredisko)
-        If v Is Nothing OrElse IsDBNull(v) Then Return -1
-        Return CInt(v)
+        Return Database.ScalarID("SELECT isnull(" & Sloupec & ",-1) FROM PROVOZOVNY_CIS_Strediska WHERE ID=@ID", "@ID", IDStredisko)
     End Function
 
     ''' <summary>Nazev strediska (bez cisla).</summary>

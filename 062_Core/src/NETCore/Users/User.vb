@@ -20,9 +20,7 @@ Public Class User
     ''' Stredisko uzivatele (UZIVATELE.set_ID_Stredisko); -1, kdyz neni nastaveno.
     ''' </summary>
     Public Shared Function IDStredisko(ByVal IDUser As Integer) As Integer
-        Dim v As Object = Database.Scalar("SELECT isnull(set_ID_Stredisko,-1) FROM UZIVATELE with (nolock) WHERE ID=@ID", "@ID", IDUser)
-        If v Is Nothing OrElse IsDBNull(v) Then Return -1
-        Return CInt(v)
+        Return Database.ScalarID("SELECT isnull(set_ID_Stredisko,-1) FROM UZIVATELE with (nolock) WHERE ID=@ID", "@ID", IDUser)
     End Function
 
     ''' <summary>
@@ -31,9 +29,7 @@ Public Class User
     ''' </summary>
     Public Shared Function IDSklad(ByVal IDUser As Integer) As Integer
         Dim Stredisko As Integer = IDStredisko(IDUser)
-        Dim v As Object = Database.Scalar("SELECT min(ID_Sklad) FROM PROVOZOVNY_Strediska_Sklady with (nolock) WHERE ID_Stredisko=@ID_Stredisko", "@ID_Stredisko", Stredisko)
-        If v Is Nothing OrElse IsDBNull(v) Then Return -1
-        Return CInt(v)
+        Return Database.ScalarID("SELECT min(ID_Sklad) FROM PROVOZOVNY_Strediska_Sklady with (nolock) WHERE ID_Stredisko=@ID_Stredisko", "@ID_Stredisko", Stredisko)
     End Function
 #End Region
 
@@ -408,9 +404,7 @@ Public Class User
 
     ''' <summary>Role uzivatele (UZIVATELE.ID_Role); -1, kdyz nema zadnou.</summary>
     Public Shared Function IDRole(ByVal IDUser As Integer) As Integer
-        Dim v As Object = Database.Scalar("SELECT isnull(ID_Role,-1) FROM UZIVATELE WHERE ID=@ID", "@ID", IDUser)
-        If v Is Nothing OrElse IsDBNull(v) Then Return -1
-        Return CInt(v)
+        Return Database.ScalarID("SELECT isnull(ID_Role,-1) FROM UZIVATELE WHERE ID=@ID", "@ID", IDUser)
     End Function
 
     ''' <summary>Volba role uzivatele v sekci (UZIVATELE_Role_Sekce); bez zaznamu plny pristup.</summary>

@@ -3,8 +3,7 @@ Partial Public Class Polozka
 
     ''' <summary>Doklad (DOKLADY), na ktery je polozka skladoveho dokladu vyfakturovana; -1 zadny.</summary>
     Public Shared Function IDDoklad(ByVal ID As Integer) As Integer
-        Dim v As Object = Database.Scalar("SELECT isnull(ID_Doklad,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
-        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
+        Return Database.ScalarID("SELECT isnull(ID_Doklad,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
     End Function
 
     ''' <summary>
@@ -28,8 +27,7 @@ Partial Public Class Polozka
 
     ''' <summary>Polozka zpetneho listu, z niz polozka ID vznikla (DOKLADY_Polozky.ID_VratkaPolozka); -1 zadna.</summary>
     Public Shared Function IDVratkaPolozka(ByVal ID As Integer) As Integer
-        Dim v As Object = Database.Scalar("SELECT isnull(ID_VratkaPolozka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
-        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
+        Return Database.ScalarID("SELECT isnull(ID_VratkaPolozka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
     End Function
 End Class
 End Namespace

@@ -33,9 +33,7 @@ Public Class Polozka
 
     ''' <summary>Skladovy doklad (DOKLADY_Prijemky) polozky; -1 zadny.</summary>
     Public Shared Function IDSkladovyDoklad(ByVal ID As Integer) As Integer
-        Dim v As Object = Database.Scalar("SELECT isnull(ID_Prijemka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
-        If v Is Nothing OrElse IsDBNull(v) Then Return -1
-        Return CInt(v)
+        Return Database.ScalarID("SELECT isnull(ID_Prijemka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
     End Function
 End Class
 End Namespace

@@ -52,8 +52,7 @@ Public Class Smlouva
     End Function
 
     Private Shared Function Cislo(ByVal Sql As String, ByVal ID As Integer) As Integer
-        Dim r As Object = Database.Scalar(Sql, "@ID", ID)
-        Return If(r Is Nothing OrElse IsDBNull(r), -1, CInt(r))
+        Return Database.ScalarID(Sql, "@ID", ID)
     End Function
 End Class
 End Namespace

@@ -3,9 +3,7 @@ Namespace NETCore.Doklady.Prijate
 Partial Public Class Polozka
     ''' <summary>Prijemka, na kterou byla polozka naskladnena (ID_Prijemka); -1 zadna.</summary>
     Public Shared Function IDPrijemka(ByVal ID As Integer) As Integer
-        Dim v As Object = Database.Scalar("SELECT isnull(ID_Prijemka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
-        If v Is Nothing OrElse IsDBNull(v) Then Return -1
-        Return CInt(v)
+        Return Database.ScalarID("SELECT isnull(ID_Prijemka,-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
     End Function
 End Class
 End Namespace

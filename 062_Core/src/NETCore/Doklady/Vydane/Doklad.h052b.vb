@@ -66,8 +66,7 @@ Partial Public Class Doklad
 
     ''' <summary>ID vydaneho dokladu s cislem Cislo (DOKLADY.Cislo_Dokladu); -1 zadny.</summary>
     Public Shared Function IDDokladu(ByVal Cislo As Object) As Integer
-        Dim v As Object = Database.Scalar("SELECT TOP 1 ID FROM DOKLADY WHERE Cislo_Dokladu=@Cislo AND ID_TypDokladu=@Typ ORDER BY ID DESC", "@Cislo", Cislo & "", "@Typ", CInt(Enums.Typy.Vydane))
-        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
+        Return Database.ScalarID("SELECT TOP 1 ID FROM DOKLADY WHERE Cislo_Dokladu=@Cislo AND ID_TypDokladu=@Typ ORDER BY ID DESC", "@Cislo", Cislo & "", "@Typ", CInt(Enums.Typy.Vydane))
     End Function
 End Class
 End Namespace

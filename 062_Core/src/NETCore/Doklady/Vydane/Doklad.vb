@@ -18,8 +18,7 @@ Public Class Doklad
     ''' <summary>Doprava dokladu (DOKLADY.ID_Doprava); doklad bez dopravy nebo neexistujici da -1.</summary>
     Public Shared ReadOnly Property IDDoprava(ByVal ID As Integer) As Integer
         Get
-            Dim r As Object = Database.Scalar("SELECT ID_Doprava FROM DOKLADY WHERE ID=@ID", "@ID", ID)
-            Return If(r Is Nothing OrElse IsDBNull(r), -1, CInt(r))
+            Return Database.ScalarID("SELECT ID_Doprava FROM DOKLADY WHERE ID=@ID", "@ID", ID)
         End Get
     End Property
 

@@ -3,8 +3,7 @@ Partial Public Class Objednavka
     ''' <summary>Dopravni sluzba objednavky odberatele (OBJEDNAVKY.ID_Doprava); -1 zadna.</summary>
     Public Shared Property IDDoprava(ByVal ID As Integer) As Integer
         Get
-        Dim v As Object = Database.Scalar("SELECT isnull(ID_Doprava,-1) FROM OBJEDNAVKY WHERE ID=@ID", "@ID", ID)
-        Return If(v Is Nothing OrElse IsDBNull(v), -1, CInt(v))
+        Return Database.ScalarID("SELECT isnull(ID_Doprava,-1) FROM OBJEDNAVKY WHERE ID=@ID", "@ID", ID)
         End Get
         Set(ByVal value As Integer)
             Provest("UPDATE OBJEDNAVKY SET ID_Doprava=@H WHERE ID=@ID", ID, value)

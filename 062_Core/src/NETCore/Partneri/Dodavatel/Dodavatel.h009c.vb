@@ -7,9 +7,7 @@ Partial Public Class Dodavatel
 
     ''' <summary>ID prvniho kontaktu, jehoz on-line sluzba (SYSTEM_Kontakty.OnlineWSType) je Typ; -1, kdyz zadny neni.</summary>
     Public Shared Function GetPartnerByWSType(ByVal Typ As OnLine.Suppliers) As Integer
-        Dim v As Object = Database.Scalar("SELECT min(ID) FROM SYSTEM_Kontakty WHERE OnlineWSType=@Typ", "@Typ", CInt(Typ))
-        If v Is Nothing OrElse IsDBNull(v) Then Return -1
-        Return CInt(v)
+        Return Database.ScalarID("SELECT min(ID) FROM SYSTEM_Kontakty WHERE OnlineWSType=@Typ", "@Typ", CInt(Typ))
     End Function
 
 End Class

@@ -6,9 +6,7 @@ Namespace NETCore.Partneri.Dodavatel
 Public Class Dodavatel
 
     Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
-        Dim v As Object = Database.Scalar("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID)
-        If IsDBNull(v) Then Return Nothing
-        Return v
+        Return Database.Hodnota("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID)
     End Function
 
     Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
