@@ -51,11 +51,7 @@ Public Class Synaptic_Kosik_Prehled
                 "LEFT JOIN PROVOZOVNY_CIS_Strediska ON PROVOZOVNY_CIS_Strediska.ID=SKLAD_Kosik.ID_Stredisko " &
                 "WHERE isnull(SKLAD_Kosik.ID_Stav,0)<>2 AND isnull(SKLAD_Kosik.IS_Deleted,0)=0 " &
                 "GROUP BY SKLAD_Kosik.ID_Zakaznik, SYSTEM_Kontakty.NazevFirmy, PROVOZOVNY_CIS_Strediska.Nazev ORDER BY min(SKLAD_Kosik.Datum)"
-            Dim DataAdap As New SqlClient.SqlDataAdapter(SQLCmd, NETCore.Database.Connection)
-            If DS.Tables.Count > 0 Then DS.Tables("Tbl").Clear()
-            DataAdap.Fill(DS, "Tbl")
-            NETCore.Database.Close(DataAdap)
-            If Grd.DataSource Is Nothing Then Grd.SetDataBinding(DS, "Tbl")
+            Synaptic_Phone_Calls.Naplnit(Grd, DS, SQLCmd)
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try

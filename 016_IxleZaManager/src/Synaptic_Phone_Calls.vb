@@ -31,14 +31,19 @@ Public Class Synaptic_Phone_Calls
                 "NETCOM_PhoneLines_Log.CallerID, v_KONTAKTY_Nazev.Nazev AS Volajici " &
                 "FROM NETCOM_PhoneLines_Log LEFT JOIN v_KONTAKTY_Nazev ON v_KONTAKTY_Nazev.ID=NETCOM_PhoneLines_Log.ID_Kontakt " &
                 "WHERE " & Podminka & " ORDER BY NETCOM_PhoneLines_Log.ID DESC"
-            Dim DataAdap As New SqlClient.SqlDataAdapter(SQLCmd, NETCore.Database.Connection)
-            If DS.Tables.Count > 0 Then DS.Tables("Tbl").Clear()
-            DataAdap.Fill(DS, "Tbl")
-            NETCore.Database.Close(DataAdap)
-            If Grd.DataSource Is Nothing Then Grd.SetDataBinding(DS, "Tbl")
+            Naplnit(Grd, DS, SQLCmd)
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
+    End Sub
+
+    ''' <summary>Fills DS's table Tbl anew with SQLCmd's rows; Grd is bound to it the first time (also the basket overview's list).</summary>
+    Friend Shared Sub Naplnit(ByVal Grd As Infragistics.Win.UltraWinGrid.UltraGrid, ByVal DS As DataSet, ByVal SQLCmd As String)
+        Dim DataAdap As New SqlClient.SqlDataAdapter(SQLCmd, NETCore.Database.Connection)
+        If DS.Tables.Count > 0 Then DS.Tables("Tbl").Clear()
+        DataAdap.Fill(DS, "Tbl")
+        NETCore.Database.Close(DataAdap)
+        If Grd.DataSource Is Nothing Then Grd.SetDataBinding(DS, "Tbl")
     End Sub
 
     Private Sub Grd_DoubleClickRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.DoubleClickRowEventArgs) Handles Grd.DoubleClickRow
