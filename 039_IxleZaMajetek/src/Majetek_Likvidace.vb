@@ -100,7 +100,7 @@ Public Class Majetek_Likvidace
         If Grd.Selected.Rows.Count = 0 Then Exit Sub
         If MsgboxTranslated("Opravdu odstranit vybrané likvidační protokoly?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
         For i As Integer = 0 To Grd.Selected.Rows.Count - 1
-            For Each Prikaz In {"DELETE MAJETEK_Pohyby WHERE ID_Druh=7 AND ID_LikvidacniProtokol=@ID",
+            For Each Prikaz As String In {"DELETE MAJETEK_Pohyby WHERE ID_Druh=7 AND ID_LikvidacniProtokol=@ID",
                              "UPDATE MAJETEK SET ID_Likvidace=-1,Is_Vyrazeno=0 WHERE ID_Likvidace=@ID",
                              "DELETE MAJETEK_Likvidace_Komise WHERE ID_Likvidace=@ID",
                              "DELETE MAJETEK_Likvidace WHERE ID=@ID"}
