@@ -3,11 +3,11 @@ Namespace NETCore.Eshop.Configuration
     Public Class Customer
 
         Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
-            Return Database.Hodnota("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID)
+            Return Partneri.Partner.Hodnota(ID, Sloupec)
         End Function
 
         Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
-            Database.Execute("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
+            Partneri.Partner.Nastavit(ID, Sloupec, Value)
         End Sub
 
         Public Shared Property Eshop_EnableChildRegistration(ByVal ID As Integer) As Boolean
@@ -160,11 +160,11 @@ Namespace NETCore.Eshop.Configuration
     Public Class CustomerAdvancedServices
 
         Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
-            Return Database.Hodnota("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID)
+            Return Partneri.Partner.Hodnota(ID, Sloupec)
         End Function
 
         Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
-            Database.Execute("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
+            Partneri.Partner.Nastavit(ID, Sloupec, Value)
         End Sub
 
         Public Shared Property TecRMI(ByVal ID As Integer) As Integer

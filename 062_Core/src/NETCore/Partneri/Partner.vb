@@ -172,12 +172,12 @@ Public Class Partner
     End Function
 #Region "Nastaveni partnera (sloupce SYSTEM_Kontakty)"
     ''' <summary>Hodnota sloupce Sloupec partnera ID (Nothing, kdyz partner neni nebo hodnota chybi).</summary>
-    Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
+    Friend Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
         Return Database.Hodnota("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID)
     End Function
 
     ''' <summary>Zapise hodnotu do sloupce Sloupec partnera ID.</summary>
-    Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
+    Friend Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
         Database.Execute("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
     End Sub
 

@@ -6,11 +6,11 @@ Namespace NETCore.Partneri.Dodavatel
 Public Class Dodavatel
 
     Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
-        Return Database.Hodnota("SELECT " & Sloupec & " FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID)
+        Return Partner.Hodnota(ID, Sloupec)
     End Function
 
     Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
-        Database.Execute("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
+        Partner.Nastavit(ID, Sloupec, Value)
     End Sub
 
     Public Shared Property OnlineWS(ByVal ID As Integer) As Boolean
