@@ -7,15 +7,7 @@ Partial Public Class Dodavatel
 
     ''' <summary>ID prvniho kontaktu, jehoz on-line sluzba (SYSTEM_Kontakty.OnlineWSType) je Typ; -1, kdyz zadny neni.</summary>
     Public Shared Function GetPartnerByWSType(ByVal Typ As OnLine.Suppliers) As Integer
-        Dim cm As New SqlCommand("SELECT min(ID) FROM SYSTEM_Kontakty WHERE OnlineWSType=@Typ", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Typ", CInt(Typ))
-            Dim v As Object = cm.ExecuteScalar()
-            If v Is Nothing OrElse IsDBNull(v) Then Return -1
-            Return CInt(v)
-        Finally
-            Database.Close(cm)
-        End Try
+        Return Database.ScalarID("SELECT min(ID) FROM SYSTEM_Kontakty WHERE OnlineWSType=@Typ", "@Typ", CInt(Typ))
     End Function
 
 End Class
