@@ -39,6 +39,11 @@ INSERT INTO UZIVATELE_Ucty (ID, ID_Uzivatel, ID_Skupina, Login, Heslo, Pin, Je_S
 SET IDENTITY_INSERT UZIVATELE_Ucty OFF
 GO
 
+-- The user's one favourite menu item, which the start puts on the main window's favourites menu
+-- (MainForm.Load_Favorites).
+INSERT INTO GLOBAL_Nabidka_Favorites (ID_Uzivatel, Klic, Nazev, Skupina, SortIndex) VALUES (1, N'CISELNIKY', N'Číselníky', N'Systém', 1)
+GO
+
 -- Settings the start reads: main trading currency (SET_ID 8 = a_Ciselnik item 1, CZK) and the
 -- currency's decimal digits (SET_ID 1990100193, read by IxlezaAppFramework.LogIn).
 INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (8, N'1')

@@ -4,6 +4,9 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 bash scripts/setup.sh
 export MONO_IOMAP=all
+# The Czech culture, as the program's users run it: the parts write dates into their SQL as text in the
+# current culture, and the database stand-in reads them day first.
+export LANG=cs_CZ.UTF-8
 # The tests get a database stand-in of their own, on its own ports, loaded afresh from db/.
 export IXLEZA_SQL_PORT=${IXLEZA_TEST_SQL_PORT:-14330} IXLEZA_PG_PORT=${IXLEZA_TEST_PG_PORT:-54330}
 export IXLEZA_PG_DATA=${IXLEZA_TEST_PG_DATA:-/var/tmp/ixleza-test-pg}

@@ -28,7 +28,8 @@ Public Class MainFormTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Ixleza.Controls.TSaver.ActiveLanguage = Language
-        For Each f In MainWindow.MdiChildren
+        ' The welcome window that the start opened stays, as the CloseAll tool leaves it.
+        For Each f In Opened()
             f.Close()
         Next
         Core.NETCore.UserInterface.MainForm.SetNew(Before)
@@ -106,13 +107,15 @@ Public Class MainFormTests
         MainWindow.RunModule("ZAMESTNANCI")
         Activate("IxleZa.Banka.FrmSeznamVypisu")
         ClickTool("CloseOther")
-        Assert.Equal({"IxleZa.Banka.FrmSeznamVypisu"}, MainWindow.MdiChildren.Select(Function(f) f.GetType.FullName))
+        Assert.Equal({"IxleZa.Banka.FrmSeznamVypisu"}, Opened.Select(Function(f) f.GetType.FullName))
         ClickTool("CloseCurrent")
-        Assert.Empty(MainWindow.MdiChildren)
+        Assert.Empty(Opened)
         MainWindow.RunModule("CISELNIKY")
         MainWindow.RunModule("BANK_VYPIS")
         ClickTool("CloseAll")
-        Assert.Empty(MainWindow.MdiChildren)
+        Assert.Empty(Opened)
+        ' The welcome window that the start opened is never closed by these tools.
+        Assert.Single(Children("IxleZa._7.Client.frmWelcome"))
     End Sub
 
     <Fact>
@@ -136,6 +139,11 @@ Public Class MainFormTests
 
     Private Shared Function Children(FormType As String) As List(Of Form)
         Return MainWindow.MdiChildren.Where(Function(f) f.GetType.FullName = FormType).ToList
+    End Function
+
+    ''' <summary>The windows opened in the main window, the start's welcome window aside.</summary>
+    Private Shared Function Opened() As List(Of Form)
+        Return MainWindow.MdiChildren.Where(Function(f) f.Name <> "frmWelcome").ToList
     End Function
 
     Private Shared Sub Activate(FormType As String)

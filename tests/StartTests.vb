@@ -87,6 +87,8 @@ Public Class StartTests
         ' The seeded user as the login dialog sets it.
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(SeededUserID, SeededUserID, -1, "Admin", "", True, SeededPassword, 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
         Dim App = Core.NETCore.Licencing.UI.AppType.AP_IXLEZA
+        ' A process keeps one session: the one that the start (LogIn) recorded ends first.
+        Core.NETCore.Users.User.SaveLogOut()
         Dim Before As Integer = Core.NETCore.Licencing.UI.GetTotalUserOnline(App)
 
         Core.NETCore.Users.User.SaveLogIn()
@@ -102,6 +104,26 @@ Public Class StartTests
         Dim Session As New Core.CurrentConnection.CurrentSessionInfo(Core.NETCore.Users.User.IDStredisko(SeededUserID), Core.NETCore.Users.User.IDSklad(SeededUserID))
         Assert.Equal(SeededCentreID, Session.IDStredisko)
         Assert.Equal(SeededWarehouseID, Session.IDSklad)
+    End Sub
+
+    <Fact>
+    Public Sub LogInShowsTheMainWindowWithTheUsersFavourites()
+        Dim Before = MainWindow
+        Core.NETCore.UserInterface.MainForm.SetNew(Nothing)
+        Core.NETCore.Logistics.Logistics.SetNew(Nothing)
+        ' The user logs off and in again: LogIn runs the whole start once more.
+        Dim Window = TestHelpers.LogIn()
+        Assert.Empty(StartErrors)
+        Assert.True(Before.IsDisposed)
+        Assert.Equal(SeededUserID, Core.CurrentConnection.mdCurrent.User.ID)
+        Assert.True(Window.Visible)
+        ' The seeded favourite (db/90_seed.sql) on the favourites menu.
+        Dim Bar = CType(GetType(IxleZa._7.Client.MainForm).GetProperty("toolbarNavigation", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Window), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+        Dim Favourites = CType(Bar.Tools("pmOblibene"), Infragistics.Win.UltraWinToolbars.PopupMenuTool)
+        Assert.Equal("Systém : Číselníky", Favourites.Tools("CISELNIKY_FAV").SharedProps.Caption)
+        ' MapClasses done: its first holder and its last.
+        Assert.Same(Window, Core.NETCore.UserInterface.MainForm.GetNew)
+        Assert.IsType(Of Ixleza._7.Logistics.PCL)(Core.NETCore.Logistics.Logistics.GetNew)
     End Sub
 
 #Region "Login dialog"
@@ -127,6 +149,7 @@ Public Class StartTests
         Private WithEvents Tick As New Timer With {.Interval = 150}
         Public StayedOpen As Boolean = False
         Public PasswordAfterRefusal As String = Nothing
+        Public ReadOnly Boxes As New List(Of String)
 
         Public Sub New(Name As String, Password As String)
             Me.Name = Name
@@ -134,14 +157,21 @@ Public Class StartTests
         End Sub
 
         Public Function Run() As Core.Login.Login.LoginReponse
+            Dim Resp As Core.Login.Login.LoginReponse
+            Answer(Sub() Resp = Core.Login.Login.LogInIxleza(F_ConnectFile, Ixleza.Controls.TSaver.Languages.cs))
+            Return Resp
+        End Function
+
+        ''' <summary>Runs Start, which opens the login dialog, while the dialog is answered.</summary>
+        Public Sub Answer(Start As Action)
             Tick.Start()
             Try
-                Return Core.Login.Login.LogInIxleza(F_ConnectFile, Ixleza.Controls.TSaver.Languages.cs)
+                Start()
             Finally
                 Tick.Stop()
                 Tick.Dispose()
             End Try
-        End Function
+        End Sub
 
         Private Shared ReadOnly Property F_ConnectFile As Core.DBConnector.DBConnector.ConnectFile
             Get
@@ -162,10 +192,12 @@ Public Class StartTests
                     ' can close it.
                     Dlg.BeginInvoke(New MethodInvoker(Sub() Dlg.DialogResult = DialogResult.OK))
                 Case 1
-                    ' Only a refusal gets here: its message box is open over the dialog.
+                    ' A message box: a refusal's, open over the dialog, or, once the user is in, an
+                    ' error box of the start that follows the login (noted by its caption).
                     If Other Is Nothing Then Return
+                    If Dlg Is Nothing OrElse Not Dlg.Visible Then Boxes.Add(Other.Text)
                     Other.Close()
-                    Step_ = 2
+                    If Dlg IsNot Nothing AndAlso Dlg.Visible Then Step_ = 2
                 Case 2
                     If Dlg Is Nothing Then Return
                     StayedOpen = Dlg.Visible

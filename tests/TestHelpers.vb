@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Reflection
 Imports System.Windows.Forms
 
 ''' <summary>What the screens' tests share: one value read from the database, a control found by name.</summary>
@@ -15,30 +16,61 @@ Public Module TestHelpers
         Return CType(c.Controls.Find(Name, True).First(), T)
     End Function
 
-    Private _MainWindow As IxleZa._7.Client.MainForm
+    Private Start As IxleZa._7.Client.IxlezaApplicationFramework.IxlezaAppFramework
 
     ''' <summary>
-    ''' 020's main window, as IxlezaAppFramework builds it after the login (behind the licence
-    ''' check): one for the run, made again if a test closed it.
+    ''' 020's main window, as IxlezaAppFramework.LogIn builds it after the login of the seeded user
+    ''' (behind the licence check, StartFixture): one for the run, made again if a test closed it.
     ''' </summary>
     Public ReadOnly Property MainWindow As IxleZa._7.Client.MainForm
         Get
-            If _MainWindow Is Nothing OrElse _MainWindow.IsDisposed Then
-                ' The start sets the connect window's language (English) before it builds the window.
-                Dim Language = Ixleza.Controls.TSaver.ActiveLanguage
-                If Language = Ixleza.Controls.TSaver.Languages._NA Then Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.en
-                Try
-                    _MainWindow = New IxleZa._7.Client.MainForm
-                    ' Shown as the start shows it: the parts' windows open inside it.
-                    _MainWindow.Show()
-                    ' Mono's MDI throws when ChildClose takes a closed child out of the window
-                    ' (MdiWindowManager); the error goes to the error handler instead of ending the run.
-                    AddHandler Application.ThreadException, Sub(s, e) Core.NETCore.UI.ErrorHandler.HandleErr(e.Exception, Reflection.MethodBase.GetCurrentMethod)
-                Finally
-                    Ixleza.Controls.TSaver.ActiveLanguage = Language
-                End Try
+            If Not Stands() Then LogIn()
+            Return CType(Window, IxleZa._7.Client.MainForm)
+        End Get
+    End Property
+
+    ''' <summary>The captions of the error boxes that the last LogIn showed.</summary>
+    Public ReadOnly StartErrors As New List(Of String)
+
+    ''' <summary>
+    ''' The start behind the licence check: 020's own LogIn, the login dialog answered with the
+    ''' seeded user's name and password. Once a main window stands, the user logs off and in again
+    ''' (ExitApplication, as the window's LogOut tool does). Error boxes are shown and noted
+    ''' meanwhile.
+    ''' </summary>
+    Public Function LogIn() As IxleZa._7.Client.MainForm
+        ' The start sets the connect window's language (English) before it logs in.
+        Dim Language = Ixleza.Controls.TSaver.ActiveLanguage
+        If Language = Ixleza.Controls.TSaver.Languages._NA Then Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.en
+        Dim Driver As New StartTests.DialogDriver("admin", "admin")
+        Core.[Shared].ErrorHandler.IsUiEnabled = True
+        Try
+            If Not Stands() Then
+                Start = New IxleZa._7.Client.IxlezaApplicationFramework.IxlezaAppFramework
+                IxleZa._7.Client.IxlezaApplicationFramework.AppFramework.ActiveFramework = Start
+                Driver.Answer(Sub() Start.GetType.GetMethod("LogIn", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Start, Nothing))
+                ' Mono's MDI throws when ChildClose takes a closed child out of the window
+                ' (MdiWindowManager); the error goes to the error handler instead of ending the run.
+                AddHandler Application.ThreadException, Sub(s, e) Core.NETCore.UI.ErrorHandler.HandleErr(e.Exception, MethodBase.GetCurrentMethod)
+            Else
+                Driver.Answer(Sub() Start.ExitApplication(True))
             End If
-            Return _MainWindow
+        Finally
+            Core.[Shared].ErrorHandler.IsUiEnabled = False
+            Ixleza.Controls.TSaver.ActiveLanguage = Language
+        End Try
+        StartErrors.Clear()
+        StartErrors.AddRange(Driver.Boxes)
+        Return MainWindow
+    End Function
+
+    Private Function Stands() As Boolean
+        Return Start IsNot Nothing AndAlso Window IsNot Nothing AndAlso Not CType(Window, Form).IsDisposed
+    End Function
+
+    Private ReadOnly Property Window As Core.NETCore.UserInterface.IMainForm
+        Get
+            Return CType(Start.GetType.GetField("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Start), Core.NETCore.UserInterface.IMainForm)
         End Get
     End Property
 End Module
