@@ -218,12 +218,21 @@ Public Class DokladyVydaneTests
         Dim Pred = Faktura("T052E-9")
         Value("UPDATE DOKLADY SET Datum_Splatnost=dateadd(day, -10, getdate()) WHERE ID=@ID", Po)
         Value("UPDATE DOKLADY SET Datum_Splatnost=dateadd(day, 5, getdate()) WHERE ID=@ID", Pred)
+        ' The tool opens the penalty invoice in its editor (PCLDoklady.Open, modal), which is closed.
+        Dim Editor As New List(Of Form)
+        AddHandler Watch.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of IxleZa.Vydej.Doklad_Faktura).Where(Function(x) x.Visible).ToList
+                                       Editor.Add(f)
+                                       f.Close()
+                                   Next
+                               End Sub
         Using F = Seznam()
             For Each c In {"T052E-8", "T052E-9"}
                 Najit(F, c)
                 Nastroj(F, "CreatePenaltyInvoice")
             Next
         End Using
+        Assert.Single(Editor)
         Assert.Equal(1.25, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID_OriginDocument=@ID AND ID_DruhDokladu=1", Po)))
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID_OriginDocument=@ID", Pred)))
     End Sub

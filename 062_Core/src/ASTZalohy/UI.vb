@@ -26,11 +26,11 @@ Public Class UI
         Cmd.Parameters.AddWithValue("@ID", IDKarta)
         Dim DR As SqlDataReader = Cmd.ExecuteReader
         If DR.Read Then
-            Stav.MJPrijem = Val(DR("MJ_Nakup") & "")
-            Stav.MJVydej = Val(DR("MJ_Prodej") & "")
-            Stav.MJVraceniZakaznik = Val(DR("MJ_Vraceni_Zakaznik") & "")
-            Stav.MJVraceniDodavatel = Val(DR("MJ_Vraceni_Dodavatel") & "")
-            Stav.MJZustatek = Val(DR("MJ_Zustatek") & "")
+            Stav.MJPrijem = Cislo(DR("MJ_Nakup"))
+            Stav.MJVydej = Cislo(DR("MJ_Prodej"))
+            Stav.MJVraceniZakaznik = Cislo(DR("MJ_Vraceni_Zakaznik"))
+            Stav.MJVraceniDodavatel = Cislo(DR("MJ_Vraceni_Dodavatel"))
+            Stav.MJZustatek = Cislo(DR("MJ_Zustatek"))
         End If
         NETCore.Database.Close(DR, Cmd)
         Return Stav
@@ -40,9 +40,17 @@ Public Class UI
     Public Shared Function GetHodnotaKarty(ByVal IDKarta As Integer) As HodnotaKarty
         Dim Cmd As New SqlCommand("SELECT Hodnota_Zustatek FROM AST_Karty WHERE ID=@ID", NETCore.Database.Connection)
         Cmd.Parameters.AddWithValue("@ID", IDKarta)
-        Dim Hodnota As New HodnotaKarty With {.HodnotaZustatek = Val(Cmd.ExecuteScalar & "")}
+        Dim Hodnota As New HodnotaKarty With {.HodnotaZustatek = Cislo(Cmd.ExecuteScalar)}
         NETCore.Database.Close(Cmd)
         Return Hodnota
+    End Function
+
+    ''' <summary>
+    ''' Cislo z databaze; NULL a zadny radek jsou nula. Val cte jen desetinnou tecku, proto se
+    ''' hodnota nepise jako text v aktualni kulture (v ceske by Val ztratil cast za carkou).
+    ''' </summary>
+    Private Shared Function Cislo(ByVal Hodnota As Object) As Double
+        Return Val(Convert.ToString(Hodnota, Globalization.CultureInfo.InvariantCulture))
     End Function
 
 End Class
