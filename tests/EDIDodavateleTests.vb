@@ -326,7 +326,7 @@ Public Class EDIDodavateleTests
             Dim List = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(F, "lstItems")
             Run(F, "btnVerifyOnline", Function() List.Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).All(Function(i) i.SubItems("stav").Value & "" <> ""))
             Dim Rows = List.Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).OrderBy(Function(i) CInt(i.Key)).Select(Function(i) i.SubItems("stav").Value & "|" & i.SubItems("potvrzeno").Value).ToList
-            Assert.Equal({"V pořádku|4.00", "Položka nenalezena|"}, Rows)
+            Assert.Equal({"V pořádku|4,00", "Položka nenalezena|"}, Rows)
         End Using
         Assert.Equal("10 0", CStr(Value("SELECT cast(max(EDI_QTY_Primary) as varchar) + ' ' + cast(min(EDI_QTY_Primary) as varchar) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", S.Item2)))
         Assert.False(Directory.Exists(Path.Combine(Store, "objednavky")))

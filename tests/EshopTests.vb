@@ -144,7 +144,7 @@ Public Class EshopTests
         Assert.Equal(CInt(Pred(1)) + 2, CInt(Po(1)))
         Assert.Equal(CInt(Pred(2)) + 1, CInt(Po(2)))
         ' Only the shop's orders make the turnover (no test leaves any).
-        Assert.StartsWith("1 234.50,- ", Po(3).Trim)
+        Assert.StartsWith("1 234,50,- ", Po(3).Trim)
     End Sub
 
     <Fact>

@@ -101,7 +101,7 @@ Public Class ObjednavkyPozadavkyTests
         Dim I = Listed(C, IDPolozka)
         Assert.NotNull(I)
         Assert.Equal("KEY_" & IDDodavatel, I.Group.Key)
-        Assert.Equal("3.00", I.SubItems(2).Value)
+        Assert.Equal("3,00", I.SubItems(2).Value)
         ' What the other branches hold of the product's group.
         Assert.Equal(6.0, CDbl(I.SubItems("Pobocky").Value))
 

@@ -13,6 +13,7 @@ Public Class StartFixture
     Public ReadOnly Response As Core.DBConnector.DBConnector.ConnectResponse
 
     Public Sub New()
+        CzechCulture()
         ' One file per test run: runs of other worktrees at the same time point at their own ports.
         ConnectFilePath = Path.Combine(Path.GetTempPath(), "ixleza-tests-" & Diagnostics.Process.GetCurrentProcess.Id & ".ns")
         StandInConnectFile.Write(ConnectFilePath)

@@ -24,6 +24,7 @@ Public Module TestHelpers
     ''' </summary>
     Public ReadOnly Property MainWindow As IxleZa._7.Client.MainForm
         Get
+            CzechCulture()
             If Not Stands() Then LogIn()
             Return CType(Window, IxleZa._7.Client.MainForm)
         End Get
@@ -73,4 +74,18 @@ Public Module TestHelpers
             Return CType(Start.GetType.GetField("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Start), Core.NETCore.UserInterface.IMainForm)
         End Get
     End Property
+
+    ''' <summary>
+    ''' The Czech culture of the run (LANG=cs_CZ.UTF-8) as the framework defines it: Mono's cs-CZ
+    ''' has an empty NaN symbol, so that an empty text reads as a number there (IsNumeric("") True,
+    ''' CInt("") an overflow). The thread that asks, and threads to come, get cs-CZ with "NaN".
+    ''' </summary>
+    Public Sub CzechCulture()
+        Dim C = Globalization.CultureInfo.CurrentCulture
+        If C.Name <> "cs-CZ" OrElse C.NumberFormat.NaNSymbol <> "" Then Return
+        C = CType(C.Clone, Globalization.CultureInfo)
+        C.NumberFormat.NaNSymbol = "NaN"
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = C
+        Threading.Thread.CurrentThread.CurrentCulture = C
+    End Sub
 End Module
