@@ -23,14 +23,15 @@ run_tests() {
   set +e
   local log
   log=$(mktemp)
+  last_log=$log
   # The X server's number follows the port, so suites in several checkouts do not pick the same one.
   xvfb-run -a -n $((IXLEZA_SQL_PORT % 10000 + 100)) mono "$runner" bin/IxleZa.Tests.dll -noshadow -parallel none "$@" >"$log" 2>&1 &
   local xpid=$!
   tail -n +1 -f --pid=$xpid "$log" &
-  # Under Mono the runner can crash or hang while it unloads after the run (fonts freed twice, its timer
-  # thread); a minute after it has finished it is stopped.
+  # Under Mono the runner can crash (fonts freed twice in libgdiplus), during the run or while it unloads
+  # after it, and then hang in its crash reporter; a minute after it has finished or crashed it is stopped.
   while kill -0 $xpid 2>/dev/null; do
-    if grep -q "Finished: " "$log"; then
+    if grep -q -e "Finished: " -e "Native Crash Reporting" "$log"; then
       for i in $(seq 60); do kill -0 $xpid 2>/dev/null || break; sleep 1; done
       pkill -9 -P $xpid 2>/dev/null || true
       break
@@ -64,6 +65,14 @@ run_tests() {
   [ $rc -eq 0 ] || tail -n 30 "$IXLEZA_PG_DATA/sqlserver.log" 2>/dev/null || true
 }
 run_tests
+# A run that the runner's crash cut short runs once more, whole, on a database loaded afresh.
+if [ -z "$failed_tests" ] && [ $rc -ne 0 ] && ! grep -q "Finished: " "$last_log"; then
+  echo "The run did not finish; running it again on a fresh database"
+  bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true
+  rm -rf "$IXLEZA_PG_DATA"
+  bash stubs/SqlServer/start.sh >/dev/null
+  run_tests
+fi
 # Up to twenty tests that failed once (seen on CI: rows of another query read on a connection) run again,
 # alone, on a database loaded afresh; a test that fails again fails the run.
 if [ $rc -ne 0 ] && [ -n "$failed_tests" ] && [ "$(wc -l <<<"$failed_tests")" -le 20 ]; then
