@@ -1,157 +1,148 @@
+Imports Partner = Core.NETCore.Partneri.Partner
+
 Namespace NETCore.Eshop.Configuration
     ''' <summary>Nastaveni e-shopu pro zakaznika (sloupce SYSTEM_Kontakty).</summary>
     Public Class Customer
 
-        Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
-            Return Partneri.Partner.Hodnota(ID, Sloupec)
-        End Function
-
-        Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
-            Partneri.Partner.Nastavit(ID, Sloupec, Value)
-        End Sub
-
         Public Shared Property Eshop_EnableChildRegistration(ByVal ID As Integer) As Boolean
             Get
-                Return Val(Hodnota(ID, "Eshop_EnableChildRegistration") & "") <> 0
+                Return Partner.Priznak(ID, "Eshop_EnableChildRegistration")
             End Get
             Set(ByVal Value As Boolean)
-                Nastavit(ID, "Eshop_EnableChildRegistration", If(Value, 1, 0))
+                Partner.Nastavit(ID, "Eshop_EnableChildRegistration", Value)
             End Set
         End Property
 
         Public Shared Property Eshop_IndividualZamykaniUctu(ByVal ID As Integer) As Boolean
             Get
-                Return Val(Hodnota(ID, "Eshop_IndividualZamykaniUctu") & "") <> 0
+                Return Partner.Priznak(ID, "Eshop_IndividualZamykaniUctu")
             End Get
             Set(ByVal Value As Boolean)
-                Nastavit(ID, "Eshop_IndividualZamykaniUctu", If(Value, 1, 0))
+                Partner.Nastavit(ID, "Eshop_IndividualZamykaniUctu", Value)
             End Set
         End Property
 
         Public Shared Property Eshop_IndividualZamykaniUctu_PocetHledani(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "Eshop_IndividualZamykaniUctu_PocetHledani") & ""))
+                Return Partner.Cislo(ID, "Eshop_IndividualZamykaniUctu_PocetHledani")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "Eshop_IndividualZamykaniUctu_PocetHledani", Value)
+                Partner.Nastavit(ID, "Eshop_IndividualZamykaniUctu_PocetHledani", Value)
             End Set
         End Property
 
         Public Shared Property Eshop_ViewBonusInfo(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "Eshop_ViewBonusInfo") & ""))
+                Return Partner.Cislo(ID, "Eshop_ViewBonusInfo")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "Eshop_ViewBonusInfo", Value)
+                Partner.Nastavit(ID, "Eshop_ViewBonusInfo", Value)
             End Set
         End Property
 
         Public Shared Property Eshop_ViewDiscount(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "Eshop_ViewDiscount") & ""))
+                Return Partner.Cislo(ID, "Eshop_ViewDiscount")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "Eshop_ViewDiscount", Value)
+                Partner.Nastavit(ID, "Eshop_ViewDiscount", Value)
             End Set
         End Property
 
         Public Shared Property Eshop_ViewInvoices(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "Eshop_ViewInvoices") & ""))
+                Return Partner.Cislo(ID, "Eshop_ViewInvoices")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "Eshop_ViewInvoices", Value)
+                Partner.Nastavit(ID, "Eshop_ViewInvoices", Value)
             End Set
         End Property
 
         Public Shared Property Eshop_ViewMechanicalItemsDetail(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "Eshop_ViewMechanicalItemsDetail") & ""))
+                Return Partner.Cislo(ID, "Eshop_ViewMechanicalItemsDetail")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "Eshop_ViewMechanicalItemsDetail", Value)
+                Partner.Nastavit(ID, "Eshop_ViewMechanicalItemsDetail", Value)
             End Set
         End Property
 
         Public Shared Property Eshop_ViewOrders(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "Eshop_ViewOrders") & ""))
+                Return Partner.Cislo(ID, "Eshop_ViewOrders")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "Eshop_ViewOrders", Value)
+                Partner.Nastavit(ID, "Eshop_ViewOrders", Value)
             End Set
         End Property
 
         Public Shared Property Eshop_ViewSellInfo(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "Eshop_ViewSellInfo") & ""))
+                Return Partner.Cislo(ID, "Eshop_ViewSellInfo")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "Eshop_ViewSellInfo", Value)
+                Partner.Nastavit(ID, "Eshop_ViewSellInfo", Value)
             End Set
         End Property
 
         Public Shared Property Eshop_ZablokovatDenniSlevy(ByVal ID As Integer) As Boolean
             Get
-                Return Val(Hodnota(ID, "Eshop_ZablokovatDenniSlevy") & "") <> 0
+                Return Partner.Priznak(ID, "Eshop_ZablokovatDenniSlevy")
             End Get
             Set(ByVal Value As Boolean)
-                Nastavit(ID, "Eshop_ZablokovatDenniSlevy", If(Value, 1, 0))
+                Partner.Nastavit(ID, "Eshop_ZablokovatDenniSlevy", Value)
             End Set
         End Property
 
         Public Shared Property Eshop_ZobrazitCislaSkupin(ByVal ID As Integer) As Boolean
             Get
-                Return Val(Hodnota(ID, "Eshop_ZobrazitCislaSkupin") & "") <> 0
+                Return Partner.Priznak(ID, "Eshop_ZobrazitCislaSkupin")
             End Get
             Set(ByVal Value As Boolean)
-                Nastavit(ID, "Eshop_ZobrazitCislaSkupin", If(Value, 1, 0))
+                Partner.Nastavit(ID, "Eshop_ZobrazitCislaSkupin", Value)
             End Set
         End Property
 
         Public Shared Property Eshop_ZpetneListyRights(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "Eshop_ZpetneListyRights") & ""))
+                Return Partner.Cislo(ID, "Eshop_ZpetneListyRights")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "Eshop_ZpetneListyRights", Value)
+                Partner.Nastavit(ID, "Eshop_ZpetneListyRights", Value)
             End Set
         End Property
 
         Public Shared Property ViewTypeStock(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "ViewTypeStock") & ""))
+                Return Partner.Cislo(ID, "ViewTypeStock")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "ViewTypeStock", Value)
+                Partner.Nastavit(ID, "ViewTypeStock", Value)
             End Set
         End Property
 
         ''' <summary>Zda e-shop zakaznikovi zobrazi zalozku (0 ano, 1 ne, 2 jen hlavnimu uctu).</summary>
         Public Shared Sub LoadList_TabViewTypes(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer)
-            Cbo.Items.Clear()
-            Cbo.Items.Add(0, Ixleza.Controls.TSaver.TranslateObject("Zobrazit"))
-            Cbo.Items.Add(1, Ixleza.Controls.TSaver.TranslateObject("Skrýt"))
-            Cbo.Items.Add(2, Ixleza.Controls.TSaver.TranslateObject("Jen hlavnímu účtu"))
-            Cbo.Value = Selected
+            Naplnit(Cbo, Selected, "Zobrazit", "Skrýt", "Jen hlavnímu účtu")
         End Sub
 
         ''' <summary>Jak e-shop ukaze stav skladu.</summary>
         Public Shared Sub LoadList_StockViewTypes(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer)
+            Naplnit(Cbo, Selected, "Množství", "Skladem / není skladem", "Nezobrazovat")
+        End Sub
+
+        ''' <summary>Volby 0, 1, 2 ... s prelozenymi texty Texty; vybrana je Selected.</summary>
+        Private Shared Sub Naplnit(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer, ByVal ParamArray Texty() As String)
             Cbo.Items.Clear()
-            Cbo.Items.Add(0, Ixleza.Controls.TSaver.TranslateObject("Množství"))
-            Cbo.Items.Add(1, Ixleza.Controls.TSaver.TranslateObject("Skladem / není skladem"))
-            Cbo.Items.Add(2, Ixleza.Controls.TSaver.TranslateObject("Nezobrazovat"))
+            For i As Integer = 0 To Texty.Length - 1
+                Cbo.Items.Add(i, Ixleza.Controls.TSaver.TranslateObject(Texty(i)))
+            Next
             Cbo.Value = Selected
         End Sub
 
         ''' <summary>Prava zakaznika k zpetnym listum v e-shopu.</summary>
         Public Shared Sub LoadList_EshopZpetneListyRights(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Selected As Integer)
-            Cbo.Items.Clear()
-            Cbo.Items.Add(0, Ixleza.Controls.TSaver.TranslateObject("Nepovoleno"))
-            Cbo.Items.Add(1, Ixleza.Controls.TSaver.TranslateObject("Jen prohlížet"))
-            Cbo.Items.Add(2, Ixleza.Controls.TSaver.TranslateObject("Vytvářet"))
-            Cbo.Value = Selected
+            Naplnit(Cbo, Selected, "Nepovoleno", "Jen prohlížet", "Vytvářet")
         End Sub
 
     End Class
@@ -159,47 +150,39 @@ Namespace NETCore.Eshop.Configuration
     ''' <summary>Rozsirene sluzby e-shopu zakaznika (sloupce SYSTEM_Kontakty).</summary>
     Public Class CustomerAdvancedServices
 
-        Private Shared Function Hodnota(ByVal ID As Integer, ByVal Sloupec As String) As Object
-            Return Partneri.Partner.Hodnota(ID, Sloupec)
-        End Function
-
-        Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
-            Partneri.Partner.Nastavit(ID, Sloupec, Value)
-        End Sub
-
         Public Shared Property TecRMI(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "TecRMI") & ""))
+                Return Partner.Cislo(ID, "TecRMI")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "TecRMI", Value)
+                Partner.Nastavit(ID, "TecRMI", Value)
             End Set
         End Property
 
         Public Shared Property Subshop(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "Subshop") & ""))
+                Return Partner.Cislo(ID, "Subshop")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "Subshop", Value)
+                Partner.Nastavit(ID, "Subshop", Value)
             End Set
         End Property
 
         Public Shared Property Mechanic(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "Mechanic") & ""))
+                Return Partner.Cislo(ID, "Mechanic")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "Mechanic", Value)
+                Partner.Nastavit(ID, "Mechanic", Value)
             End Set
         End Property
 
         Public Shared Property LAXIMO(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "LAXIMO") & ""))
+                Return Partner.Cislo(ID, "LAXIMO")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "LAXIMO", Value)
+                Partner.Nastavit(ID, "LAXIMO", Value)
             End Set
         End Property
 

@@ -90,7 +90,7 @@ Public Class Partner
     ''' </summary>
     Public Shared ReadOnly Property ZkratkaDodavatele(ByVal ID As Integer) As String
         Get
-            Return Trim(Database.Scalar("SELECT JeDodavatel_Zkratka FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID) & "")
+            Return Text(ID, "JeDodavatel_Zkratka")
         End Get
     End Property
 
@@ -181,27 +181,49 @@ Public Class Partner
         Database.Execute("UPDATE SYSTEM_Kontakty SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
     End Sub
 
+    ''' <summary>Priznak zapsany jako 1/0.</summary>
+    Friend Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Boolean)
+        Nastavit(ID, Sloupec, If(Value, 1, 0))
+    End Sub
+
+    ''' <summary>Hodnota sloupce jako priznak (cislo ruzne od 0), cele cislo, desetinne cislo a text bez mezer na okrajich; chybejici je False, 0, "".</summary>
+    Friend Shared Function Priznak(ByVal ID As Integer, ByVal Sloupec As String) As Boolean
+        Return Desetinne(ID, Sloupec) <> 0
+    End Function
+
+    Friend Shared Function Cislo(ByVal ID As Integer, ByVal Sloupec As String) As Integer
+        Return CInt(Desetinne(ID, Sloupec))
+    End Function
+
+    Friend Shared Function Desetinne(ByVal ID As Integer, ByVal Sloupec As String) As Double
+        Return Val(Hodnota(ID, Sloupec) & "")
+    End Function
+
+    Friend Shared Function Text(ByVal ID As Integer, ByVal Sloupec As String) As String
+        Return Trim(Hodnota(ID, Sloupec) & "")
+    End Function
+
     Public Shared Property AutoFinisherAggregateSplitByDeliveryAddress(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "AutoFinisherAggregateSplitByDeliveryAddress") & "") <> 0
+            Return Priznak(ID, "AutoFinisherAggregateSplitByDeliveryAddress")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "AutoFinisherAggregateSplitByDeliveryAddress", If(Value, 1, 0))
+            Nastavit(ID, "AutoFinisherAggregateSplitByDeliveryAddress", Value)
         End Set
     End Property
 
     Public Shared Property AutoFinisherAggregateSplitByTransport(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "AutoFinisherAggregateSplitByTransport") & "") <> 0
+            Return Priznak(ID, "AutoFinisherAggregateSplitByTransport")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "AutoFinisherAggregateSplitByTransport", If(Value, 1, 0))
+            Nastavit(ID, "AutoFinisherAggregateSplitByTransport", Value)
         End Set
     End Property
 
     Public Shared Property AutoFinisherCashDocOverloadBehavior(ByVal ID As Integer, Optional ByVal VcetneVychozi As Boolean = False) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "AutoFinisherCashDocOverloadBehavior") & ""))
+            Return Cislo(ID, "AutoFinisherCashDocOverloadBehavior")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "AutoFinisherCashDocOverloadBehavior", Value)
@@ -210,7 +232,7 @@ Public Class Partner
 
     Public Shared Property AutoFinisherCashInvoiceOverloadBehavior(ByVal ID As Integer, Optional ByVal VcetneVychozi As Boolean = False) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "AutoFinisherCashInvoiceOverloadBehavior") & ""))
+            Return Cislo(ID, "AutoFinisherCashInvoiceOverloadBehavior")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "AutoFinisherCashInvoiceOverloadBehavior", Value)
@@ -219,7 +241,7 @@ Public Class Partner
 
     Public Shared Property AutoFinisherCorrectionItemsBehavior(ByVal ID As Integer, Optional ByVal VcetneVychozi As Boolean = False) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "AutoFinisherCorrectionItemsBehavior") & ""))
+            Return Cislo(ID, "AutoFinisherCorrectionItemsBehavior")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "AutoFinisherCorrectionItemsBehavior", Value)
@@ -228,7 +250,7 @@ Public Class Partner
 
     Public Shared Property AutoFinisherCreditOverloadBehavior(ByVal ID As Integer, Optional ByVal VcetneVychozi As Boolean = False) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "AutoFinisherCreditOverloadBehavior") & ""))
+            Return Cislo(ID, "AutoFinisherCreditOverloadBehavior")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "AutoFinisherCreditOverloadBehavior", Value)
@@ -237,7 +259,7 @@ Public Class Partner
 
     Public Shared Property BonusPointsProfil(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "BonusPointsProfil") & ""))
+            Return Cislo(ID, "BonusPointsProfil")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "BonusPointsProfil", Value)
@@ -246,7 +268,7 @@ Public Class Partner
 
     Public Shared Property BonusPointsType(ByVal ID As Integer) As BunusPointsTypes
         Get
-            Return CType(CInt(Val(Hodnota(ID, "BonusPointsType") & "")), BunusPointsTypes)
+            Return CType(Cislo(ID, "BonusPointsType"), BunusPointsTypes)
         End Get
         Set(ByVal Value As BunusPointsTypes)
             Nastavit(ID, "BonusPointsType", CInt(Value))
@@ -255,7 +277,7 @@ Public Class Partner
 
     Public Shared Property CustomOrderOption(ByVal ID As Integer) As CustomOrderTypes
         Get
-            Return CType(CInt(Val(Hodnota(ID, "CustomOrderOption") & "")), CustomOrderTypes)
+            Return CType(Cislo(ID, "CustomOrderOption"), CustomOrderTypes)
         End Get
         Set(ByVal Value As CustomOrderTypes)
             Nastavit(ID, "CustomOrderOption", CInt(Value))
@@ -264,7 +286,7 @@ Public Class Partner
 
     Public Shared Property CustomOrderProfileID(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "CustomOrderProfileID") & ""))
+            Return Cislo(ID, "CustomOrderProfileID")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "CustomOrderProfileID", Value)
@@ -273,16 +295,16 @@ Public Class Partner
 
     Public Shared Property CustomOrder_BasicAllow(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "CustomOrder_BasicAllow") & "") <> 0
+            Return Priznak(ID, "CustomOrder_BasicAllow")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_BasicAllow", If(Value, 1, 0))
+            Nastavit(ID, "CustomOrder_BasicAllow", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_BasicIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "CustomOrder_BasicIDAlternativeStock") & ""))
+            Return Cislo(ID, "CustomOrder_BasicIDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "CustomOrder_BasicIDAlternativeStock", Value)
@@ -291,7 +313,7 @@ Public Class Partner
 
     Public Shared Property CustomOrder_BasicIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "CustomOrder_BasicIDTransport") & ""))
+            Return Cislo(ID, "CustomOrder_BasicIDTransport")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "CustomOrder_BasicIDTransport", Value)
@@ -300,25 +322,25 @@ Public Class Partner
 
     Public Shared Property CustomOrder_BasicTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "CustomOrder_BasicTakeBO") & "") <> 0
+            Return Priznak(ID, "CustomOrder_BasicTakeBO")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_BasicTakeBO", If(Value, 1, 0))
+            Nastavit(ID, "CustomOrder_BasicTakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_IntradayAllow(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "CustomOrder_IntradayAllow") & "") <> 0
+            Return Priznak(ID, "CustomOrder_IntradayAllow")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_IntradayAllow", If(Value, 1, 0))
+            Nastavit(ID, "CustomOrder_IntradayAllow", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_IntradayIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "CustomOrder_IntradayIDAlternativeStock") & ""))
+            Return Cislo(ID, "CustomOrder_IntradayIDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "CustomOrder_IntradayIDAlternativeStock", Value)
@@ -327,7 +349,7 @@ Public Class Partner
 
     Public Shared Property CustomOrder_IntradayIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "CustomOrder_IntradayIDTransport") & ""))
+            Return Cislo(ID, "CustomOrder_IntradayIDTransport")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "CustomOrder_IntradayIDTransport", Value)
@@ -336,25 +358,25 @@ Public Class Partner
 
     Public Shared Property CustomOrder_IntradayTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "CustomOrder_IntradayTakeBO") & "") <> 0
+            Return Priznak(ID, "CustomOrder_IntradayTakeBO")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_IntradayTakeBO", If(Value, 1, 0))
+            Nastavit(ID, "CustomOrder_IntradayTakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_PersonalFastAllow(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "CustomOrder_PersonalFastAllow") & "") <> 0
+            Return Priznak(ID, "CustomOrder_PersonalFastAllow")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_PersonalFastAllow", If(Value, 1, 0))
+            Nastavit(ID, "CustomOrder_PersonalFastAllow", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_PersonalFastIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "CustomOrder_PersonalFastIDAlternativeStock") & ""))
+            Return Cislo(ID, "CustomOrder_PersonalFastIDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "CustomOrder_PersonalFastIDAlternativeStock", Value)
@@ -363,25 +385,25 @@ Public Class Partner
 
     Public Shared Property CustomOrder_PersonalFastTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "CustomOrder_PersonalFastTakeBO") & "") <> 0
+            Return Priznak(ID, "CustomOrder_PersonalFastTakeBO")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_PersonalFastTakeBO", If(Value, 1, 0))
+            Nastavit(ID, "CustomOrder_PersonalFastTakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockAllow(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "CustomOrder_StockAllow") & "") <> 0
+            Return Priznak(ID, "CustomOrder_StockAllow")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_StockAllow", If(Value, 1, 0))
+            Nastavit(ID, "CustomOrder_StockAllow", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "CustomOrder_StockIDAlternativeStock") & ""))
+            Return Cislo(ID, "CustomOrder_StockIDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "CustomOrder_StockIDAlternativeStock", Value)
@@ -390,7 +412,7 @@ Public Class Partner
 
     Public Shared Property CustomOrder_StockIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "CustomOrder_StockIDTransport") & ""))
+            Return Cislo(ID, "CustomOrder_StockIDTransport")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "CustomOrder_StockIDTransport", Value)
@@ -399,25 +421,25 @@ Public Class Partner
 
     Public Shared Property CustomOrder_StockTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "CustomOrder_StockTakeBO") & "") <> 0
+            Return Priznak(ID, "CustomOrder_StockTakeBO")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_StockTakeBO", If(Value, 1, 0))
+            Nastavit(ID, "CustomOrder_StockTakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockProducentAllow(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "CustomOrder_StockProducentAllow") & "") <> 0
+            Return Priznak(ID, "CustomOrder_StockProducentAllow")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_StockProducentAllow", If(Value, 1, 0))
+            Nastavit(ID, "CustomOrder_StockProducentAllow", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockProducentIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "CustomOrder_StockProducentIDAlternativeStock") & ""))
+            Return Cislo(ID, "CustomOrder_StockProducentIDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "CustomOrder_StockProducentIDAlternativeStock", Value)
@@ -426,7 +448,7 @@ Public Class Partner
 
     Public Shared Property CustomOrder_StockProducentIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "CustomOrder_StockProducentIDTransport") & ""))
+            Return Cislo(ID, "CustomOrder_StockProducentIDTransport")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "CustomOrder_StockProducentIDTransport", Value)
@@ -435,25 +457,25 @@ Public Class Partner
 
     Public Shared Property CustomOrder_StockProducentTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "CustomOrder_StockProducentTakeBO") & "") <> 0
+            Return Priznak(ID, "CustomOrder_StockProducentTakeBO")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_StockProducentTakeBO", If(Value, 1, 0))
+            Nastavit(ID, "CustomOrder_StockProducentTakeBO", Value)
         End Set
     End Property
 
     Public Shared Property ExcludeAutoFinisher(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "ExcludeAutoFinisher") & "") <> 0
+            Return Priznak(ID, "ExcludeAutoFinisher")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "ExcludeAutoFinisher", If(Value, 1, 0))
+            Nastavit(ID, "ExcludeAutoFinisher", Value)
         End Set
     End Property
 
     Public Shared Property ExtID(ByVal ID As Integer) As String
         Get
-            Return Trim(Hodnota(ID, "ExtID") & "")
+            Return Text(ID, "ExtID")
         End Get
         Set(ByVal Value As String)
             Nastavit(ID, "ExtID", Value)
@@ -462,16 +484,16 @@ Public Class Partner
 
     Public Shared Property ExtIDUse(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "ExtIDUse") & "") <> 0
+            Return Priznak(ID, "ExtIDUse")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "ExtIDUse", If(Value, 1, 0))
+            Nastavit(ID, "ExtIDUse", Value)
         End Set
     End Property
 
     Public Shared Property IDVlastnik(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "ID_Vlastnik") & ""))
+            Return Cislo(ID, "ID_Vlastnik")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "ID_Vlastnik", Value)
@@ -480,16 +502,16 @@ Public Class Partner
 
     Public Shared Property JeDodavatel(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "JeDodavatel") & "") <> 0
+            Return Priznak(ID, "JeDodavatel")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "JeDodavatel", If(Value, 1, 0))
+            Nastavit(ID, "JeDodavatel", Value)
         End Set
     End Property
 
     Public Shared Property Osloveni(ByVal ID As Integer) As String
         Get
-            Return Trim(Hodnota(ID, "Osloveni") & "")
+            Return Text(ID, "Osloveni")
         End Get
         Set(ByVal Value As String)
             Nastavit(ID, "Osloveni", Value)
@@ -498,7 +520,7 @@ Public Class Partner
 
     Public Shared Property PaymentTypeCorrection(ByVal ID As Integer) As Payments.Enums.PaymentTypes
         Get
-            Return CType(CInt(Val(Hodnota(ID, "PaymentTypeCorrection") & "")), Payments.Enums.PaymentTypes)
+            Return CType(Cislo(ID, "PaymentTypeCorrection"), Payments.Enums.PaymentTypes)
         End Get
         Set(ByVal Value As Payments.Enums.PaymentTypes)
             Nastavit(ID, "PaymentTypeCorrection", CInt(Value))
@@ -507,16 +529,16 @@ Public Class Partner
 
     Public Shared Property PlatceDPH(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "PlatceDPH") & "") <> 0
+            Return Priznak(ID, "PlatceDPH")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "PlatceDPH", If(Value, 1, 0))
+            Nastavit(ID, "PlatceDPH", Value)
         End Set
     End Property
 
     Public Shared Property PredkontaceByPartner(ByVal ID As Integer) As String
         Get
-            Return Trim(Hodnota(ID, "PredkontaceByPartner") & "")
+            Return Text(ID, "PredkontaceByPartner")
         End Get
         Set(ByVal Value As String)
             Nastavit(ID, "PredkontaceByPartner", Value)
@@ -525,16 +547,16 @@ Public Class Partner
 
     Public Shared Property PredkontaceUse(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "PredkontaceUse") & "") <> 0
+            Return Priznak(ID, "PredkontaceUse")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "PredkontaceUse", If(Value, 1, 0))
+            Nastavit(ID, "PredkontaceUse", Value)
         End Set
     End Property
 
     Public Shared Property PriceListExportXMLConfig(ByVal ID As Integer) As String
         Get
-            Return Trim(Hodnota(ID, "PriceListExportXMLConfig") & "")
+            Return Text(ID, "PriceListExportXMLConfig")
         End Get
         Set(ByVal Value As String)
             Nastavit(ID, "PriceListExportXMLConfig", Value)
@@ -543,16 +565,16 @@ Public Class Partner
 
     Public Shared Property Refakturace(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "Refakturace") & "") <> 0
+            Return Priznak(ID, "Refakturace")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "Refakturace", If(Value, 1, 0))
+            Nastavit(ID, "Refakturace", Value)
         End Set
     End Property
 
     Public Shared Property RefakturaceProcenta(ByVal ID As Integer) As Double
         Get
-            Return Val(Hodnota(ID, "RefakturaceProcenta") & "")
+            Return Desetinne(ID, "RefakturaceProcenta")
         End Get
         Set(ByVal Value As Double)
             Nastavit(ID, "RefakturaceProcenta", Value)
@@ -561,34 +583,34 @@ Public Class Partner
 
     Public Shared Property RequireDeliveryConfirmation(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "RequireDeliveryConfirmation") & "") <> 0
+            Return Priznak(ID, "RequireDeliveryConfirmation")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "RequireDeliveryConfirmation", If(Value, 1, 0))
+            Nastavit(ID, "RequireDeliveryConfirmation", Value)
         End Set
     End Property
 
     Public Shared Property SPECConfiguration(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "SPECConfiguration") & "") <> 0
+            Return Priznak(ID, "SPECConfiguration")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "SPECConfiguration", If(Value, 1, 0))
+            Nastavit(ID, "SPECConfiguration", Value)
         End Set
     End Property
 
     Public Shared Property SPECDOCLineEnabled(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "SPECDOCLineEnabled") & "") <> 0
+            Return Priznak(ID, "SPECDOCLineEnabled")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "SPECDOCLineEnabled", If(Value, 1, 0))
+            Nastavit(ID, "SPECDOCLineEnabled", Value)
         End Set
     End Property
 
     Public Shared Property SPECDOCLineNumber(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "SPECDOCLineNumber") & ""))
+            Return Cislo(ID, "SPECDOCLineNumber")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "SPECDOCLineNumber", Value)
@@ -597,7 +619,7 @@ Public Class Partner
 
     Public Shared Property SPECVATBase(ByVal ID As Integer) As Double
         Get
-            Return Val(Hodnota(ID, "SPECVATBase") & "")
+            Return Desetinne(ID, "SPECVATBase")
         End Get
         Set(ByVal Value As Double)
             Nastavit(ID, "SPECVATBase", Value)
@@ -606,16 +628,16 @@ Public Class Partner
 
     Public Shared Property SPECVATEnabled(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "SPECVATEnabled") & "") <> 0
+            Return Priznak(ID, "SPECVATEnabled")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "SPECVATEnabled", If(Value, 1, 0))
+            Nastavit(ID, "SPECVATEnabled", Value)
         End Set
     End Property
 
     Public Shared Property SPECVATReduced(ByVal ID As Integer) As Double
         Get
-            Return Val(Hodnota(ID, "SPECVATReduced") & "")
+            Return Desetinne(ID, "SPECVATReduced")
         End Get
         Set(ByVal Value As Double)
             Nastavit(ID, "SPECVATReduced", Value)
@@ -624,7 +646,7 @@ Public Class Partner
 
     Public Shared Property SYNCChargePercent_Merged(ByVal ID As Integer) As Double
         Get
-            Return Val(Hodnota(ID, "SYNCChargePercent_Merged") & "")
+            Return Desetinne(ID, "SYNCChargePercent_Merged")
         End Get
         Set(ByVal Value As Double)
             Nastavit(ID, "SYNCChargePercent_Merged", Value)
@@ -633,7 +655,7 @@ Public Class Partner
 
     Public Shared Property SYNCChargePercent_Separate(ByVal ID As Integer) As Double
         Get
-            Return Val(Hodnota(ID, "SYNCChargePercent_Separate") & "")
+            Return Desetinne(ID, "SYNCChargePercent_Separate")
         End Get
         Set(ByVal Value As Double)
             Nastavit(ID, "SYNCChargePercent_Separate", Value)
@@ -642,16 +664,16 @@ Public Class Partner
 
     Public Shared Property SYNCEnabled(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "SYNCEnabled") & "") <> 0
+            Return Priznak(ID, "SYNCEnabled")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "SYNCEnabled", If(Value, 1, 0))
+            Nastavit(ID, "SYNCEnabled", Value)
         End Set
     End Property
 
     Public Shared Property SYNCLogin(ByVal ID As Integer) As String
         Get
-            Return Trim(Hodnota(ID, "SYNCLogin") & "")
+            Return Text(ID, "SYNCLogin")
         End Get
         Set(ByVal Value As String)
             Nastavit(ID, "SYNCLogin", Value)
@@ -660,7 +682,7 @@ Public Class Partner
 
     Public Shared Property SYNCPwd(ByVal ID As Integer) As String
         Get
-            Return Trim(Hodnota(ID, "SYNCPwd") & "")
+            Return Text(ID, "SYNCPwd")
         End Get
         Set(ByVal Value As String)
             Nastavit(ID, "SYNCPwd", Value)
@@ -669,7 +691,7 @@ Public Class Partner
 
     Public Shared Property SkupinaObjednavek(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "SkupinaObjednavek") & ""))
+            Return Cislo(ID, "SkupinaObjednavek")
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "SkupinaObjednavek", Value)
@@ -678,7 +700,7 @@ Public Class Partner
 
     Public Shared Property VariableSymbol(ByVal ID As Integer) As String
         Get
-            Return Trim(Hodnota(ID, "VariableSymbol") & "")
+            Return Text(ID, "VariableSymbol")
         End Get
         Set(ByVal Value As String)
             Nastavit(ID, "VariableSymbol", Value)
@@ -734,7 +756,7 @@ Public Class Partner
 
     Public Shared Property DefaultPrintReportForGroup(ByVal ID As Integer, ByVal Group As DefaultReportGroup) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "DefaultReport_" & SkupinaSloupec(Group)) & ""))
+            Return Cislo(ID, "DefaultReport_" & SkupinaSloupec(Group))
         End Get
         Set(ByVal Value As Integer)
             Nastavit(ID, "DefaultReport_" & SkupinaSloupec(Group), Value)
@@ -753,7 +775,7 @@ Public Class Partner
 
     ''' <summary>Stupen provereni karty (ID_Provereni); uzivatel s nizsim ji nesmi otevrit.</summary>
     Public Shared Function Approving(ByVal ID As Integer) As Integer
-        Return CInt(Val(Hodnota(ID, "ID_Provereni") & ""))
+        Return Cislo(ID, "ID_Provereni")
     End Function
 
     Public Shared Function get_Approving(ByVal ID As Integer) As Integer
@@ -808,7 +830,7 @@ Public Class Partner
     ''' <summary>Prijemce zbozi partnera (ID_PrijemceZbozi); -1, kdyz neni nastaven.</summary>
     Public Shared ReadOnly Property IDPrijemce(ByVal ID As Integer, ByVal ForDate As Date) As Integer
         Get
-            Dim v As Integer = CInt(Val(Hodnota(ID, "ID_PrijemceZbozi") & ""))
+            Dim v As Integer = Cislo(ID, "ID_PrijemceZbozi")
             Return If(v > 0, v, -1)
         End Get
     End Property
@@ -873,7 +895,7 @@ Public Class Partner
 
     ''' <summary>Mena partnera (SYSTEM_Kontakty.ID_Mena); -1, kdyz nema zadnou.</summary>
     Public Shared Function IDCurrency(ByVal ID As Integer) As Integer
-        Dim v As Integer = CInt(Val(Hodnota(ID, "ID_Mena") & ""))
+        Dim v As Integer = Cislo(ID, "ID_Mena")
         Return If(v > 0, v, -1)
     End Function
 
@@ -924,15 +946,11 @@ Public Class Partner
 
     ''' <summary>Splatnost faktur partnera ve dnech (SYSTEM_Kontakty.Splatnost, jinak 14).</summary>
     Public Shared Function Maturity(ByVal ID As Integer) As Integer
-        Dim v As Object = Sloupec(ID, "SELECT Splatnost FROM SYSTEM_Kontakty WHERE ID=@ID")
-        Return If(v Is Nothing OrElse IsDBNull(v), 14, CInt(v))
+        Dim v As Object = Hodnota(ID, "Splatnost")
+        Return If(v Is Nothing, 14, CInt(v))
     End Function
 
 
-
-    Private Shared Function Sloupec(ByVal ID As Integer, ByVal Sql As String) As Object
-        Return Database.Scalar(Sql, "@ID", ID)
-    End Function
 
     ''' <summary>Jmeno skupiny ve sloupci DefaultReport_*: prvni jmeno jeji hodnoty v poradi deklarace.</summary>
     Private Shared Function SkupinaSloupec(ByVal Group As DefaultReportGroup) As String
@@ -940,7 +958,7 @@ Public Class Partner
     End Function
     ''' <summary>Dodavateli se na skladovy stitek tiskne cizi kod polozky (SYSTEM_Kontakty.TisknoutCiziKodNaSkladovyStitek = 1).</summary>
     Public Shared Function TisknoutCiziKodNaSkladovyStitek(ByVal ID As Integer) As Boolean
-        Return Val(Database.Scalar("SELECT TisknoutCiziKodNaSkladovyStitek FROM SYSTEM_Kontakty WHERE ID=@ID", "@ID", ID) & "") = 1
+        Return Desetinne(ID, "TisknoutCiziKodNaSkladovyStitek") = 1
     End Function
 End Class
 End Namespace

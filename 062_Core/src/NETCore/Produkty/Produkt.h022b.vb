@@ -89,27 +89,32 @@ Partial Public Class Produkt
         NULL = 3
     End Enum
 
-    ''' <summary>Filtr seznamu produktu, jak ho upravuje 022 frmFiltrProduktu; vychozi: vse vypnuto, marze ve vsech oblastech.</summary>
-    Public Class Filtr
+    ''' <summary>Kriteria spolecna filtru produktu a filtru skupin (Skupina.Filtr): zapnuti, rozsah cisel karet, marze, nakupni ceny a MOC.</summary>
+    Public Class FiltrRozsahy
         Public Enabled As Boolean = False
-        Public ViewIgnoredPriceGenaration As FilterBoolean = FilterBoolean.NULL
-        Public ViewArchived As FilterBoolean = FilterBoolean.NULL
-        Public ViewCardWithImages As FilterBoolean = FilterBoolean.NULL
-        Public ViewNoNulled As FilterBoolean = FilterBoolean.NULL
         Public ViewCardsNum As Boolean = False
         Public ViewCardsNum_From As String = ""
         Public ViewCardsNum_To As String = ""
         Public Marze_OdDo_Zapnuto As Boolean = False
         Public Marze_Od_Procent As Double = 0
         Public Marze_Do_Procent As Double = 0
-        Public Marze_OdDo_AllAreas As Boolean = True
-        Public Marze_OdDo_SelectedAreaID As Integer = -1
         Public NakCena_OdDo_Zapnuto As Boolean = False
         Public NakCena_Od As Double = 0
         Public NakCena_Do As Double = 0
         Public MOC_OdDo_Zapnuto As Boolean = False
         Public MOC_Od As Double = 0
         Public MOC_Do As Double = 0
+    End Class
+
+    ''' <summary>Filtr seznamu produktu, jak ho upravuje 022 frmFiltrProduktu; vychozi: vse vypnuto, marze ve vsech oblastech.</summary>
+    Public Class Filtr
+        Inherits FiltrRozsahy
+        Public ViewIgnoredPriceGenaration As FilterBoolean = FilterBoolean.NULL
+        Public ViewArchived As FilterBoolean = FilterBoolean.NULL
+        Public ViewCardWithImages As FilterBoolean = FilterBoolean.NULL
+        Public ViewNoNulled As FilterBoolean = FilterBoolean.NULL
+        Public Marze_OdDo_AllAreas As Boolean = True
+        Public Marze_OdDo_SelectedAreaID As Integer = -1
         Public Filter_Brand As Boolean = False
         Public Filter_Brand_Name As String = ""
         Public Filter_Supplier As Boolean = False

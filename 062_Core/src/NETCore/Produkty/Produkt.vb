@@ -105,19 +105,12 @@ Public Class Produkt
 
     ''' <summary>Karty produktu skupiny IDSkupina (SKLAD_Produkty.ID_Parent); BezArchivu vynecha archivovane.</summary>
     Public Shared Function GetListProducts(ByVal IDSkupina As Integer, ByVal BezArchivu As Boolean) As List(Of Integer)
-        Dim l As New List(Of Integer)
-        Dim cm As New SqlCommand("SELECT ID FROM SKLAD_Produkty WHERE ID_Parent=@ID AND (@Bez=0 OR isnull(Archivace,0)=0) ORDER BY ID", Database.Connection)
-        cm.Parameters.AddWithValue("@ID", IDSkupina)
-        cm.Parameters.AddWithValue("@Bez", If(BezArchivu, 1, 0))
-        Dim rd As SqlDataReader = cm.ExecuteReader
-        Try
-            While rd.Read
-                l.Add(CInt(rd(0)))
-            End While
-        Finally
-            Database.Close(rd, cm)
-        End Try
-        Return l
+        Return IDs(Database.Tabulka("SELECT ID FROM SKLAD_Produkty WHERE ID_Parent=@ID AND (@Bez=0 OR isnull(Archivace,0)=0) ORDER BY ID", "@ID", IDSkupina, "@Bez", If(BezArchivu, 1, 0)))
+    End Function
+
+    ''' <summary>Cisla z prvniho sloupce radku t.</summary>
+    Friend Shared Function IDs(ByVal t As DataTable) As List(Of Integer)
+        Return t.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToList
     End Function
 
     ''' <summary>Tabulka karet zbozi a skupin.</summary>

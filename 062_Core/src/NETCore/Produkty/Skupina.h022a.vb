@@ -18,28 +18,28 @@ Partial Public Class Skupina
     ''' <summary>Skupina je v XML feedu (SKLAD_Produkty.IsInXmlFeed 1/0).</summary>
     Public Shared WriteOnly Property IsInXmlFeed(ByVal IDSkupina As Integer) As Boolean
         Set(ByVal value As Boolean)
-            Zapsat("IsInXmlFeed", IDSkupina, If(value, 1, 0))
+            Zapsat("IsInXmlFeed", IDSkupina, value)
         End Set
     End Property
 
     ''' <summary>Export skupiny do ceniku (SKLAD_Produkty.ExportCenik_Skupiny 1/0).</summary>
     Public Shared WriteOnly Property ExportInPricelist_Groups(ByVal IDSkupina As Integer) As Boolean
         Set(ByVal value As Boolean)
-            Zapsat("ExportCenik_Skupiny", IDSkupina, If(value, 1, 0))
+            Zapsat("ExportCenik_Skupiny", IDSkupina, value)
         End Set
     End Property
 
     ''' <summary>Export produktu skupiny do ceniku (SKLAD_Produkty.ExportCenik_Produkty 1/0).</summary>
     Public Shared WriteOnly Property ExportInPricelist_Products(ByVal IDSkupina As Integer) As Boolean
         Set(ByVal value As Boolean)
-            Zapsat("ExportCenik_Produkty", IDSkupina, If(value, 1, 0))
+            Zapsat("ExportCenik_Produkty", IDSkupina, value)
         End Set
     End Property
 
     ''' <summary>Skupina je novinka (SKLAD_Produkty.IsNew 1/0).</summary>
     Public Shared WriteOnly Property Novinka(ByVal IDSkupina As Integer) As Boolean
         Set(ByVal value As Boolean)
-            Zapsat("IsNew", IDSkupina, If(value, 1, 0))
+            Zapsat("IsNew", IDSkupina, value)
         End Set
     End Property
 

@@ -10,7 +10,7 @@ Partial Public Class Skupina
 
     ''' <summary>Filtr seznamu karet skupin, jak ho upravuje 022 frmFiltrSkupin; vychozi: vse vypnuto.</summary>
     Public Class Filtr
-        Public Enabled As Boolean = False
+        Inherits Produkt.FiltrRozsahy
         Public ViewIgnoredPriceGenaration As FilterBoolean = FilterBoolean.All
         Public ViewIndividualPriority As FilterBoolean = FilterBoolean.All
         Public ViewArchived As FilterBoolean = FilterBoolean.All
@@ -19,18 +19,6 @@ Partial Public Class Skupina
         Public ViewNoNulled As FilterBoolean = FilterBoolean.All
         Public ViewPriceLock As FilterBoolean = FilterBoolean.All
         Public ViewTecDocLock As FilterBoolean = FilterBoolean.All
-        Public ViewCardsNum As Boolean = False
-        Public ViewCardsNum_From As String = ""
-        Public ViewCardsNum_To As String = ""
-        Public Marze_OdDo_Zapnuto As Boolean = False
-        Public Marze_Od_Procent As Double = 0
-        Public Marze_Do_Procent As Double = 0
-        Public NakCena_OdDo_Zapnuto As Boolean = False
-        Public NakCena_Od As Double = 0
-        Public NakCena_Do As Double = 0
-        Public MOC_OdDo_Zapnuto As Boolean = False
-        Public MOC_Od As Double = 0
-        Public MOC_Do As Double = 0
         Public MOC_NotSetView As FilterBoolean = FilterBoolean.All
         Public Intentifikator As Boolean = False
         Public IndentA As String = ""

@@ -62,7 +62,7 @@ Partial Public Class Skupina
             Return Val(Hodnota("Nahrady_Stav", IDSkupina) & "") = 1
         End Get
         Set(ByVal value As Boolean)
-            Zapsat("Nahrady_Stav", IDSkupina, If(value, 1, 0))
+            Zapsat("Nahrady_Stav", IDSkupina, value)
         End Set
     End Property
 
@@ -72,7 +72,7 @@ Partial Public Class Skupina
             Return Val(Hodnota("BonusSystem_Individual", IDSkupina) & "") = 1
         End Get
         Set(ByVal value As Boolean)
-            Zapsat("BonusSystem_Individual", IDSkupina, If(value, 1, 0))
+            Zapsat("BonusSystem_Individual", IDSkupina, value)
         End Set
     End Property
 

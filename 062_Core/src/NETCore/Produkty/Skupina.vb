@@ -153,6 +153,11 @@ Public Class Skupina
         NETCore.Database.Execute("UPDATE SKLAD_Produkty SET " & Sloupec & "=@Hodnota WHERE ID=@ID", "@Hodnota", value, "@ID", IDSkupina)
     End Sub
 
+    ''' <summary>Priznak zapsany jako 1/0.</summary>
+    Private Shared Sub Zapsat(ByVal Sloupec As String, ByVal IDSkupina As Integer, ByVal value As Boolean)
+        Zapsat(Sloupec, IDSkupina, If(value, 1, 0))
+    End Sub
+
     ''' <summary>Bodova hodnota nakupu skupiny v bonusovem programu (SKLAD_Produkty.BonusovySystem_BodovaHodnotaNakup); bez ni 0.</summary>
     Public Shared Property BonusovySystem_BodovaHodnotaNakup(ByVal IDSkupina As Integer) As Double
         Get

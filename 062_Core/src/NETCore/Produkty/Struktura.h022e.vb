@@ -8,6 +8,8 @@ Namespace NETCore.Produkty
 ''' </summary>
 Partial Public Class Struktura
 
+    Private Const Skupiny As String = "SKLAD_CIS_ProduktoveSkupiny"
+
     Private Shared Sub Zapsat(ByVal Tabulka As String, ByVal Sloupec As String, ByVal ID As Integer, ByVal Hodnota As Object)
         Database.Execute("UPDATE " & Tabulka & " SET " & Sloupec & "=@V WHERE ID=@ID", "@ID", ID, "@V", Hodnota)
     End Sub
@@ -15,27 +17,27 @@ Partial Public Class Struktura
     ''' <summary>Prvni spravce skupiny/podskupiny (ID_Manager).</summary>
     Public Shared WriteOnly Property IDManager(ByVal ID As Integer) As Integer
         Set(value As Integer)
-            Zapsat("SKLAD_CIS_ProduktoveSkupiny", "ID_Manager", ID, value)
+            Zapsat(Skupiny, "ID_Manager", ID, value)
         End Set
     End Property
 
     ''' <summary>Druhy spravce skupiny/podskupiny (ID_Manager2).</summary>
     Public Shared WriteOnly Property IDSpravce1(ByVal ID As Integer) As Integer
         Set(value As Integer)
-            Zapsat("SKLAD_CIS_ProduktoveSkupiny", "ID_Manager2", ID, value)
+            Zapsat(Skupiny, "ID_Manager2", ID, value)
         End Set
     End Property
 
     ''' <summary>Treti spravce skupiny/podskupiny (ID_Manager3).</summary>
     Public Shared WriteOnly Property IDSpravce2(ByVal ID As Integer) As Integer
         Set(value As Integer)
-            Zapsat("SKLAD_CIS_ProduktoveSkupiny", "ID_Manager3", ID, value)
+            Zapsat(Skupiny, "ID_Manager3", ID, value)
         End Set
     End Property
 
     Public Shared WriteOnly Property Priority(ByVal ID As Integer) As Integer
         Set(value As Integer)
-            Zapsat("SKLAD_CIS_ProduktoveSkupiny", "Priority", ID, value)
+            Zapsat(Skupiny, "Priority", ID, value)
         End Set
     End Property
 
@@ -47,25 +49,25 @@ Partial Public Class Struktura
 
     Public Shared WriteOnly Property Quality(ByVal ID As Integer) As Integer
         Set(value As Integer)
-            Zapsat("SKLAD_CIS_ProduktoveSkupiny", "Quality", ID, value)
+            Zapsat(Skupiny, "Quality", ID, value)
         End Set
     End Property
 
     Public Shared WriteOnly Property Significance(ByVal ID As Integer) As Double
         Set(value As Double)
-            Zapsat("SKLAD_CIS_ProduktoveSkupiny", "Significance", ID, value)
+            Zapsat(Skupiny, "Significance", ID, value)
         End Set
     End Property
 
     Public Shared WriteOnly Property IsLocked(ByVal ID As Integer) As Boolean
         Set(value As Boolean)
-            Zapsat("SKLAD_CIS_ProduktoveSkupiny", "Locked", ID, If(value, 1, 0))
+            Zapsat(Skupiny, "Locked", ID, If(value, 1, 0))
         End Set
     End Property
 
     Public Shared WriteOnly Property CelniKod(ByVal ID As Integer) As String
         Set(value As String)
-            Zapsat("SKLAD_CIS_ProduktoveSkupiny", "CelniKod", ID, value)
+            Zapsat(Skupiny, "CelniKod", ID, value)
         End Set
     End Property
 

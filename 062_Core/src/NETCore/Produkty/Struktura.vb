@@ -60,8 +60,7 @@ Public Class Struktura
     ''' <summary>Skupina (uroven 1) nad podskupinou IDPodskupina; -1 kdyz neni. Zapis podskupinu prevesi.</summary>
     Public Shared Property IDSkupina(ByVal IDPodskupina As Integer) As Integer
         Get
-            Dim o As Object = Prikaz("SELECT ID_Parent FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID AND ID_Level=2", IDPodskupina, -1)
-            Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+            Return Database.ScalarID("SELECT ID_Parent FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID AND ID_Level=2", "@ID", IDPodskupina)
         End Get
         Set(value As Integer)
             Prikaz("UPDATE SKLAD_CIS_ProduktoveSkupiny SET ID_Parent=@Cil WHERE ID=@ID AND ID_Level=2; " &
@@ -72,8 +71,7 @@ Public Class Struktura
     ''' <summary>Podskupina (uroven 2) sortimentu IDSortiment; -1 kdyz neni. Zapis sortiment prevesi.</summary>
     Public Shared Property IDPodskupina(ByVal IDSortiment As Integer) As Integer
         Get
-            Dim o As Object = Prikaz("SELECT ID_Skupina FROM SKLAD_CIS_Sortimenty WHERE ID=@ID", IDSortiment, -1)
-            Return If(o Is Nothing OrElse IsDBNull(o), -1, CInt(o))
+            Return Database.ScalarID("SELECT ID_Skupina FROM SKLAD_CIS_Sortimenty WHERE ID=@ID", "@ID", IDSortiment)
         End Get
         Set(value As Integer)
             Prikaz("UPDATE SKLAD_CIS_Sortimenty SET ID_Skupina=@Cil WHERE ID=@ID; " &
@@ -108,18 +106,7 @@ Public Class Struktura
 
     ''' <summary>ID radku, ktere vrati SQL s parametrem @ID.</summary>
     Private Shared Function Seznam(ByVal SQL As String, ByVal ID As Integer) As List(Of Integer)
-        Dim l As New List(Of Integer)
-        Dim cm As New SqlCommand(SQL, Database.Connection)
-        cm.Parameters.AddWithValue("@ID", ID)
-        Dim rd As SqlDataReader = cm.ExecuteReader
-        Try
-            While rd.Read
-                l.Add(CInt(rd(0)))
-            End While
-        Finally
-            Database.Close(rd, cm)
-        End Try
-        Return l
+        Return Produkt.IDs(Database.Tabulka(SQL, "@ID", ID))
     End Function
 
     ''' <summary>Odstrani podskupinu s jejimi sortimenty.</summary>

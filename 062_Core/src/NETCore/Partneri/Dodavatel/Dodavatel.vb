@@ -9,133 +9,129 @@ Public Class Dodavatel
         Return Partner.Hodnota(ID, Sloupec)
     End Function
 
-    Private Shared Sub Nastavit(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
-        Partner.Nastavit(ID, Sloupec, Value)
-    End Sub
-
     Public Shared Property OnlineWS(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "OnlineWS") & "") <> 0
+            Return Partner.Priznak(ID, "OnlineWS")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "OnlineWS", If(Value, 1, 0))
+            Partner.Nastavit(ID, "OnlineWS", Value)
         End Set
     End Property
 
     Public Shared Property OnlineWSType(ByVal ID As Integer) As OnLine.Suppliers
         Get
-            Return CType(CInt(Val(Hodnota(ID, "OnlineWSType") & "")), OnLine.Suppliers)
+            Return CType(Partner.Cislo(ID, "OnlineWSType"), OnLine.Suppliers)
         End Get
         Set(ByVal Value As OnLine.Suppliers)
-            Nastavit(ID, "OnlineWSType", CInt(Value))
+            Partner.Nastavit(ID, "OnlineWSType", CInt(Value))
         End Set
     End Property
 
     Public Shared Property OnlineWSUpdateOFFLine(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "OnlineWSUpdateOFFLine") & "") <> 0
+            Return Partner.Priznak(ID, "OnlineWSUpdateOFFLine")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "OnlineWSUpdateOFFLine", If(Value, 1, 0))
+            Partner.Nastavit(ID, "OnlineWSUpdateOFFLine", Value)
         End Set
     End Property
 
     Public Shared Property UsePrefixResolution(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "UsePrefixResolution") & "") <> 0
+            Return Partner.Priznak(ID, "UsePrefixResolution")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "UsePrefixResolution", If(Value, 1, 0))
+            Partner.Nastavit(ID, "UsePrefixResolution", Value)
         End Set
     End Property
 
     Public Shared Property UseBrandResolution(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "UseBrandResolution") & "") <> 0
+            Return Partner.Priznak(ID, "UseBrandResolution")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "UseBrandResolution", If(Value, 1, 0))
+            Partner.Nastavit(ID, "UseBrandResolution", Value)
         End Set
     End Property
 
     Public Shared Property NavyseniNakupniCenyProcenta(ByVal ID As Integer) As Double
         Get
-            Return Val(Hodnota(ID, "NavyseniNakupniCenyProcenta") & "")
+            Return Partner.Desetinne(ID, "NavyseniNakupniCenyProcenta")
         End Get
         Set(ByVal Value As Double)
-            Nastavit(ID, "NavyseniNakupniCenyProcenta", Value)
+            Partner.Nastavit(ID, "NavyseniNakupniCenyProcenta", Value)
         End Set
     End Property
 
     Public Shared Property EDIAvailability(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "EDIAvailability") & "") <> 0
+            Return Partner.Priznak(ID, "EDIAvailability")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "EDIAvailability", If(Value, 1, 0))
+            Partner.Nastavit(ID, "EDIAvailability", Value)
         End Set
     End Property
 
     Public Shared Property EDIAutomatedOrderEnabled(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "EDIAutomatedOrderEnabled") & "") <> 0
+            Return Partner.Priznak(ID, "EDIAutomatedOrderEnabled")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "EDIAutomatedOrderEnabled", If(Value, 1, 0))
+            Partner.Nastavit(ID, "EDIAutomatedOrderEnabled", Value)
         End Set
     End Property
 
     Public Shared Property EDIDontUseMinicross(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "EDIDontUseMinicross") & "") <> 0
+            Return Partner.Priznak(ID, "EDIDontUseMinicross")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "EDIDontUseMinicross", If(Value, 1, 0))
+            Partner.Nastavit(ID, "EDIDontUseMinicross", Value)
         End Set
     End Property
 
     Public Shared Property EDIPercentCharge(ByVal ID As Integer) As Double
         Get
-            Return Val(Hodnota(ID, "EDIPercentCharge") & "")
+            Return Partner.Desetinne(ID, "EDIPercentCharge")
         End Get
         Set(ByVal Value As Double)
-            Nastavit(ID, "EDIPercentCharge", Value)
+            Partner.Nastavit(ID, "EDIPercentCharge", Value)
         End Set
     End Property
 
     Public Shared Property EDISendCustomInfo(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "EDISendCustomInfo") & "") <> 0
+            Return Partner.Priznak(ID, "EDISendCustomInfo")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "EDISendCustomInfo", If(Value, 1, 0))
+            Partner.Nastavit(ID, "EDISendCustomInfo", Value)
         End Set
     End Property
 
     Public Shared Property EDISupplierWSType(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "EDISupplierWSType") & ""))
+            Return Partner.Cislo(ID, "EDISupplierWSType")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "EDISupplierWSType", Value)
+            Partner.Nastavit(ID, "EDISupplierWSType", Value)
         End Set
     End Property
 
     Public Shared Property EDIUseStrediskoLogin(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "EDIUseStrediskoLogin") & "") <> 0
+            Return Partner.Priznak(ID, "EDIUseStrediskoLogin")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "EDIUseStrediskoLogin", If(Value, 1, 0))
+            Partner.Nastavit(ID, "EDIUseStrediskoLogin", Value)
         End Set
     End Property
 
     Public Shared Property EDIUseSupplierInternalCode(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "EDIUseSupplierInternalCode") & "") <> 0
+            Return Partner.Priznak(ID, "EDIUseSupplierInternalCode")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "EDIUseSupplierInternalCode", If(Value, 1, 0))
+            Partner.Nastavit(ID, "EDIUseSupplierInternalCode", Value)
         End Set
     End Property
 
@@ -148,110 +144,110 @@ Public Class Dodavatel
 
     Public Shared Property StandardDeliveryTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "StandardDeliveryTakeBO") & "") <> 0
+            Return Partner.Priznak(ID, "StandardDeliveryTakeBO")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "StandardDeliveryTakeBO", If(Value, 1, 0))
+            Partner.Nastavit(ID, "StandardDeliveryTakeBO", Value)
         End Set
     End Property
 
     Public Shared Property ReturnDays(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "ReturnDays") & ""))
+            Return Partner.Cislo(ID, "ReturnDays")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "ReturnDays", Value)
+            Partner.Nastavit(ID, "ReturnDays", Value)
         End Set
     End Property
 
     Public Shared Property MergeWarehouseTo(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "MergeWarehouseTo") & ""))
+            Return Partner.Cislo(ID, "MergeWarehouseTo")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "MergeWarehouseTo", Value)
+            Partner.Nastavit(ID, "MergeWarehouseTo", Value)
         End Set
     End Property
 
     Public Shared Property HideWhsOnEshop(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "HideWhsOnEshop") & "") <> 0
+            Return Partner.Priznak(ID, "HideWhsOnEshop")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "HideWhsOnEshop", If(Value, 1, 0))
+            Partner.Nastavit(ID, "HideWhsOnEshop", Value)
         End Set
     End Property
 
     Public Shared Property DeliveryTermHours(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "DeliveryTermHours") & ""))
+            Return Partner.Cislo(ID, "DeliveryTermHours")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "DeliveryTermHours", Value)
+            Partner.Nastavit(ID, "DeliveryTermHours", Value)
         End Set
     End Property
 
     Public Shared Property DeliveryTermDays(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota(ID, "DeliveryTermDays") & ""))
+            Return Partner.Cislo(ID, "DeliveryTermDays")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "DeliveryTermDays", Value)
+            Partner.Nastavit(ID, "DeliveryTermDays", Value)
         End Set
     End Property
 
     Public Shared Property EDIDefaultImportType(ByVal ID As Integer) As ImportType
         Get
-            Return CType(CInt(Val(Hodnota(ID, "EDIDefaultImportType") & "")), ImportType)
+            Return CType(Partner.Cislo(ID, "EDIDefaultImportType"), ImportType)
         End Get
         Set(ByVal Value As ImportType)
-            Nastavit(ID, "EDIDefaultImportType", CInt(Value))
+            Partner.Nastavit(ID, "EDIDefaultImportType", CInt(Value))
         End Set
     End Property
 
     Public Shared Property BonusovySystem_IndividualniHodnota(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Hodnota(ID, "BonusovySystem_IndividualniHodnota") & "") <> 0
+            Return Partner.Priznak(ID, "BonusovySystem_IndividualniHodnota")
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "BonusovySystem_IndividualniHodnota", If(Value, 1, 0))
+            Partner.Nastavit(ID, "BonusovySystem_IndividualniHodnota", Value)
         End Set
     End Property
 
     Public Shared Property BonusovySystem_BodovaHodnotaFaktura(ByVal ID As Integer) As Double
         Get
-            Return Val(Hodnota(ID, "BonusovySystem_BodovaHodnotaFaktura") & "")
+            Return Partner.Desetinne(ID, "BonusovySystem_BodovaHodnotaFaktura")
         End Get
         Set(ByVal Value As Double)
-            Nastavit(ID, "BonusovySystem_BodovaHodnotaFaktura", Value)
+            Partner.Nastavit(ID, "BonusovySystem_BodovaHodnotaFaktura", Value)
         End Set
     End Property
 
     Public Shared Property BonusovySystem_BodovaHodnotaDobropis(ByVal ID As Integer) As Double
         Get
-            Return Val(Hodnota(ID, "BonusovySystem_BodovaHodnotaDobropis") & "")
+            Return Partner.Desetinne(ID, "BonusovySystem_BodovaHodnotaDobropis")
         End Get
         Set(ByVal Value As Double)
-            Nastavit(ID, "BonusovySystem_BodovaHodnotaDobropis", Value)
+            Partner.Nastavit(ID, "BonusovySystem_BodovaHodnotaDobropis", Value)
         End Set
     End Property
     ''' <summary>Carove kody dodavatele: kolik znaku se na zacatku a na konci kodu nepouziva.</summary>
     Public Class BarCodes
         Public Shared Property NeplatneZnaky_Pocatek(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "BarCode_NeplatneZnaky_Pocatek") & ""))
+                Return Partner.Cislo(ID, "BarCode_NeplatneZnaky_Pocatek")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "BarCode_NeplatneZnaky_Pocatek", Value)
+                Partner.Nastavit(ID, "BarCode_NeplatneZnaky_Pocatek", Value)
             End Set
         End Property
 
         Public Shared Property NeplatneZnaky_Konec(ByVal ID As Integer) As Integer
             Get
-                Return CInt(Val(Hodnota(ID, "BarCode_NeplatneZnaky_Konec") & ""))
+                Return Partner.Cislo(ID, "BarCode_NeplatneZnaky_Konec")
             End Get
             Set(ByVal Value As Integer)
-                Nastavit(ID, "BarCode_NeplatneZnaky_Konec", Value)
+                Partner.Nastavit(ID, "BarCode_NeplatneZnaky_Konec", Value)
             End Set
         End Property
 
@@ -270,7 +266,7 @@ Public Class Dodavatel
             Return Hodnota(ID, "ImportFields") & ""
         End Get
         Set(ByVal Value As String)
-            Nastavit(ID, "ImportFields", Value)
+            Partner.Nastavit(ID, "ImportFields", Value)
         End Set
     End Property
 
