@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports Core.Setting.Structures
 
 Namespace Setting
@@ -15,12 +14,7 @@ Public Class SettingForBankaPokladnaUhrady
     Public Shared ReadOnly Property BankovniUcty() As List(Of BankUcet)
         Get
             Dim Result As New List(Of BankUcet)
-            Dim dt As New DataTable
-            Using cn As SqlConnection = NETCore.Database.Connection
-                Dim cm As New SqlCommand("SELECT * FROM GLOBAL_BankovniUcty WHERE isnull(Je_Platny,1)=1 ORDER BY isnull(Je_Hlavni,0) DESC, ID", cn)
-                dt.Load(cm.ExecuteReader)
-            End Using
-            For Each r As DataRow In dt.Rows
+            For Each r As DataRow In NETCore.Database.Tabulka("SELECT * FROM GLOBAL_BankovniUcty WHERE isnull(Je_Platny,1)=1 ORDER BY isnull(Je_Hlavni,0) DESC, ID").Rows
                 Result.Add(Ucet(r))
             Next
             Return Result
@@ -30,12 +24,7 @@ Public Class SettingForBankaPokladnaUhrady
     ''' <summary>Ucet firmy podle ID; neznamy ucet ma ID -1 a prazdne texty.</summary>
     Public Shared ReadOnly Property DetailBankovnihoUctu(ByVal ID As Integer) As BankUcet
         Get
-            Dim dt As New DataTable
-            Using cn As SqlConnection = NETCore.Database.Connection
-                Dim cm As New SqlCommand("SELECT * FROM GLOBAL_BankovniUcty WHERE ID=@ID", cn)
-                cm.Parameters.AddWithValue("@ID", ID)
-                dt.Load(cm.ExecuteReader)
-            End Using
+            Dim dt As DataTable = NETCore.Database.Tabulka("SELECT * FROM GLOBAL_BankovniUcty WHERE ID=@ID", "@ID", ID)
             If dt.Rows.Count = 0 Then
                 Return New BankUcet With {.ID = -1, .IDMena = -1, .NazevBanky = "", .KodBanky = "", .Mena = "", .Ucet_Predcisli = "", .Ucet_Cislo = "", .Ucet_Kompletni = "", .num_IBAN = "", .num_Swift = "", .Popis = ""}
             End If
@@ -71,14 +60,8 @@ Public Class SettingForBankaPokladnaUhrady
     Public Overloads Shared ReadOnly Property BankovniUcet(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal MenaUctu As Integer) As Core.Shared.Setting.Structures.NastaveniBankovnihoUctu
         Get
             Dim u As New Core.Shared.Setting.Structures.NastaveniBankovnihoUctu With {.NazevBanky = "", .KodBanky = "", .ID_Mena = -1, .Mena = "", .Ucet_Predcisli = "", .Ucet_Cislo = "", .Ucet_Kompletni = "", .num_BLZ = "", .num_IBAN = "", .num_Swift = "", .Popis = "", .SystemoveCisloUctu = "", .CisloUctuProTisk = ""}
-            Dim dt As New DataTable
-            Using cn As SqlConnection = NETCore.Database.Connection
-                Dim cm As New SqlCommand("SELECT TOP 1 * FROM GLOBAL_BankovniUcty WHERE ID_Mena IN (@Mena, @Hlavni) ORDER BY CASE WHEN ID_Mena=@Mena THEN 0 ELSE 1 END, CASE WHEN ID_Stredisko=@Stredisko THEN 0 ELSE 1 END, isnull(Je_Platny,1) DESC, isnull(Je_Hlavni,0) DESC, ID", cn)
-                cm.Parameters.AddWithValue("@Mena", MenaUctu)
-                cm.Parameters.AddWithValue("@Hlavni", SettingForMenaKurz.HlavniObchodniMena)
-                cm.Parameters.AddWithValue("@Stredisko", If(Session Is Nothing, -1, Session.IDStredisko))
-                dt.Load(cm.ExecuteReader)
-            End Using
+            Dim dt As DataTable = NETCore.Database.Tabulka("SELECT TOP 1 * FROM GLOBAL_BankovniUcty WHERE ID_Mena IN (@Mena, @Hlavni) ORDER BY CASE WHEN ID_Mena=@Mena THEN 0 ELSE 1 END, CASE WHEN ID_Stredisko=@Stredisko THEN 0 ELSE 1 END, isnull(Je_Platny,1) DESC, isnull(Je_Hlavni,0) DESC, ID",
+                                                           "@Mena", MenaUctu, "@Hlavni", SettingForMenaKurz.HlavniObchodniMena, "@Stredisko", If(Session Is Nothing, -1, Session.IDStredisko))
             If dt.Rows.Count = 0 Then Return u
             Dim r As DataRow = dt.Rows(0)
             Dim b As BankUcet = Ucet(r)
@@ -111,41 +94,36 @@ Public Class SettingForBankaPokladnaUhrady
     ''' <summary>Adresar, ve kterem import hleda soubory bankovnich vypisu.</summary>
     Public Shared ReadOnly Property AdresarProBankovniVypisy() As String
         Get
-            Return Value(100045001, "")
+            Return Globalni.Text(100045001, "")
         End Get
     End Property
 
     ''' <summary>Prikaz jen na hlavni, overeny a uzamceny ucet partnera.</summary>
     Public Shared ReadOnly Property PrikazyKontrolovatOverenyUcet() As Boolean
         Get
-            Return Val(Value(100045002, "0")) = 1
+            Return Globalni.Priznak(100045002, "0")
         End Get
     End Property
 
     ''' <summary>Prikaz jen k dokladu schvalenemu k uhrade.</summary>
     Public Shared ReadOnly Property PrikazyKontrolovatSchvaleniUhrady() As Boolean
         Get
-            Return Val(Value(100045003, "0")) = 1
+            Return Globalni.Priznak(100045003, "0")
         End Get
     End Property
 
     ''' <summary>Prikaz k dobropisu jen potvrzenemu zakaznikem.</summary>
     Public Shared ReadOnly Property PrikazyKontrolovatPotvrzeniDobropisu() As Boolean
         Get
-            Return Val(Value(100045004, "0")) = 1
+            Return Globalni.Priznak(100045004, "0")
         End Get
     End Property
 
     ''' <summary>Prikaz k dobropisu jen kdyz jsou vsechny jeho doklady uhrazeny.</summary>
     Public Shared ReadOnly Property PrikazyKontrolovatStavDokladuDobropisu() As Boolean
         Get
-            Return Val(Value(100045005, "0")) = 1
+            Return Globalni.Priznak(100045005, "0")
         End Get
     End Property
-
-    Private Shared Function Value(ByVal SetID As Integer, ByVal DefaultValue As String) As String
-        Core.[Shared].Service.VerifySetID(SetID, DefaultValue)
-        Return Trim(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", SetID) & "")
-    End Function
 End Class
 End Namespace

@@ -5,26 +5,22 @@ Namespace Setting
 ''' </summary>
 Public Class SettingForBonusovyProgram
 
-    Private Shared Function Value(ByVal ID As Integer) As Double
-        Return Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", ID) & "")
-    End Function
-
     Public Shared ReadOnly Property HodnotaBoduProFaktury() As Double
         Get
-            Return Value(200014001)
+            Return Globalni.Cislo(200014001)
         End Get
     End Property
 
     Public Shared ReadOnly Property HodnotaBoduProDobropis() As Double
         Get
-            Return Value(200014002)
+            Return Globalni.Cislo(200014002)
         End Get
     End Property
 
     ''' <summary>Hodnota jednoho bodu pri jeho cerpani (sleva za body), nastaveni 200014003.</summary>
     Public Shared ReadOnly Property HodnotaBoduPriPouziti() As Double
         Get
-            Return Value(200014003)
+            Return Globalni.Cislo(200014003)
         End Get
     End Property
 

@@ -6,24 +6,20 @@ Namespace Setting
 Public Class SettingForCallRecorder
     Public Shared ReadOnly Property CallRecorderSQLStoreServerIPAdress() As String
         Get
-            Return Value(100001001)
+            Return Trim(Globalni.Text(100001001))
         End Get
     End Property
 
     Public Shared ReadOnly Property CallRecorderSQLStoreUser() As String
         Get
-            Return Value(100001002)
+            Return Trim(Globalni.Text(100001002))
         End Get
     End Property
 
     Public Shared ReadOnly Property CallRecorderSQLStorePassword() As String
         Get
-            Return Value(100001003)
+            Return Trim(Globalni.Text(100001003))
         End Get
     End Property
-
-    Private Shared Function Value(ByVal SetID As Integer) As String
-        Return Trim(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", SetID) & "")
-    End Function
 End Class
 End Namespace

@@ -6,35 +6,31 @@ Namespace Setting
 ''' </summary>
 Public Class SettingForObjednavky
 
-    Private Shared Function Hodnota(ByVal ID As Integer) As String
-        Return NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", ID) & ""
-    End Function
-
     ''' <summary>Pocet dni, po ktere je prijata objednavka platna pro realizaci.</summary>
     Public Shared ReadOnly Property DobaPlatnostiObjednavky() As Integer
         Get
-            Return CInt(Val(Hodnota(100053070)))
+            Return Globalni.CeleCislo(100053070)
         End Get
     End Property
 
     ''' <summary>Realizace bere zbozi skupiny jako zamenitelne jen u dodavatelu s Price_GlobalPricing.</summary>
     Public Shared ReadOnly Property PriRealizaciZohlednovatZamenitelnostDleGPCDodavatelu() As Boolean
         Get
-            Return Val(Hodnota(100053071)) = 1
+            Return Globalni.Priznak(100053071)
         End Get
     End Property
 
     ''' <summary>Seznam realizace ukazuje skladove pozice skupin.</summary>
     Public Shared ReadOnly Property VRealizaciZobrazovatPozice() As Boolean
         Get
-            Return Val(Hodnota(100053072)) = 1
+            Return Globalni.Priznak(100053072)
         End Get
     End Property
 
     ''' <summary>Pozastavene polozky (OBJEDNAVKY_Polozky.WorkStateID jine nez 0) se neobjednavaji (053 ctlOrderRequests).</summary>
     Public Shared ReadOnly Property PausedItems() As Boolean
         Get
-            Return Val(Hodnota(100053210)) = 1
+            Return Globalni.Priznak(100053210)
         End Get
     End Property
 
@@ -43,20 +39,20 @@ Public Class SettingForObjednavky
     ''' (SET_ID 100053221; plati pro vsechna strediska).
     ''' </summary>
     Public Shared Function ExpedovatPouzePripraveneMnozstvi(ByVal IDStredisko As Integer) As Boolean
-        Return Val(Hodnota(100053221)) = 1
+        Return Globalni.Priznak(100053221)
     End Function
 
     ''' <summary>Polozky objednane u dodavatele se pri realizaci vydavaji podle skladu, i kdyz se jinak vydava jen pripravene (SET_ID 100053222).</summary>
     Public Shared ReadOnly Property ExpedovatObjednaneuDodavatele() As Boolean
         Get
-            Return Val(Hodnota(100053222)) = 1
+            Return Globalni.Priznak(100053222)
         End Get
     End Property
 
     ''' <summary>Objednavky s individualnim rezimem jen z e-shopu: uzavreni kosiku kontaktniho centra kosik nerozdeluje (SET_ID 100016290).</summary>
     Public Shared ReadOnly Property CustomOrderOnlyOnEshop() As Boolean
         Get
-            Return Val(Hodnota(100016290)) = 1
+            Return Globalni.Priznak(100016290)
         End Get
     End Property
 

@@ -8,7 +8,7 @@ Public Class SettingForPBX
     ''' </summary>
     Public Shared ReadOnly Property UsedPBXInterfaceType() As NETCore.Hardware.PBX.PBXInterfaceType
         Get
-            Return CInt(Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 200002001) & ""))
+            Return Globalni.CeleCislo(200002001)
         End Get
     End Property
 End Class

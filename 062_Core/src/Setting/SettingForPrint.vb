@@ -37,79 +37,75 @@ Public Class SettingForPrint
     ''' </summary>
     Public Shared ReadOnly Property FiskalPrintStandartniPokladniDoklad() As Boolean
         Get
-            Return Val(Global.Core.NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 100017001) & "") <> 0
+            Return Globalni.Cislo(100017001) <> 0
         End Get
     End Property
 
 
-    Private Shared Function GlobalniHodnota(ByVal ID As Integer) As String
-        Return Global.Core.NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", ID) & ""
-    End Function
-
     ''' <summary>Doklady se smi posilat e-mailem (SET_ID 100018001; chybejici radek = ne).</summary>
     Public Shared ReadOnly Property AllowSendDocumentsViaEmail As Boolean
         Get
-            Return Val(GlobalniHodnota(100018001)) <> 0
+            Return Globalni.Cislo(100018001) <> 0
         End Get
     End Property
 
     ''' <summary>Predmet e-mailu s tiskopisem skupiny Skupina (SET_ID 100018100 + skupina).</summary>
     Public Shared ReadOnly Property Subject(ByVal Skupina As Integer) As String
         Get
-            Return GlobalniHodnota(100018100 + Skupina)
+            Return Globalni.Text(100018100 + Skupina)
         End Get
     End Property
 
     ''' <summary>Text e-mailu s tiskopisem skupiny Skupina (SET_ID 100018200 + skupina).</summary>
     Public Shared ReadOnly Property EmailBody(ByVal Skupina As Integer) As String
         Get
-            Return GlobalniHodnota(100018200 + Skupina)
+            Return Globalni.Text(100018200 + Skupina)
         End Get
     End Property
     ''' <summary>Pred tiskem stitku polozek dokladu se nabidne vyber tiskopisu (SET_ID 100018010; chybejici radek = ne).</summary>
     Public Shared ReadOnly Property ShowReportSelectDialogForStockLabelPrint As Boolean
         Get
-            Return Val(GlobalniHodnota(100018010)) <> 0
+            Return Globalni.Cislo(100018010) <> 0
         End Get
     End Property
 
     ''' <summary>K e-mailu s dokladem se nepridavaji adresy pobocek odberatele (SET_ID 100018011; chybejici radek = ne).</summary>
     Public Shared ReadOnly Property NotAddEmailsOfBranchesForSendingDocuments As Boolean
         Get
-            Return Val(GlobalniHodnota(100018011)) <> 0
+            Return Globalni.Cislo(100018011) <> 0
         End Get
     End Property
 
     ''' <summary>Faktura se netiskne pro ucetni (SET_ID 100018012; chybejici radek = ne).</summary>
     Public Shared ReadOnly Property DisableAccountPrint_Faktura As Boolean
         Get
-            Return Val(GlobalniHodnota(100018012)) <> 0
+            Return Globalni.Cislo(100018012) <> 0
         End Get
     End Property
 
     ''' <summary>Paragon a dobropis se netisknou pro ucetni (SET_ID 100018120, 100018121; chybejici radek = ne).</summary>
     Public Shared ReadOnly Property DisableAccountPrint_Paragon As Boolean
         Get
-            Return Val(GlobalniHodnota(100018120)) <> 0
+            Return Globalni.Cislo(100018120) <> 0
         End Get
     End Property
 
     Public Shared ReadOnly Property DisableAccountPrint_Dobropis As Boolean
         Get
-            Return Val(GlobalniHodnota(100018121)) <> 0
+            Return Globalni.Cislo(100018121) <> 0
         End Get
     End Property
 
     ''' <summary>Paragon na fiskalni pokladne: s hlavickou zakaznika (SET_ID 100018122) a s dodacim listem (SET_ID 100018123); chybejici radek = ne.</summary>
     Public Shared ReadOnly Property FiskalFillCustomerHeader As Boolean
         Get
-            Return Val(GlobalniHodnota(100018122)) <> 0
+            Return Globalni.Cislo(100018122) <> 0
         End Get
     End Property
 
     Public Shared ReadOnly Property FiskalPrintDodaciList As Boolean
         Get
-            Return Val(GlobalniHodnota(100018123)) <> 0
+            Return Globalni.Cislo(100018123) <> 0
         End Get
     End Property
 

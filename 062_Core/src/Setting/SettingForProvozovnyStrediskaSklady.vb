@@ -39,28 +39,23 @@ Namespace Setting
         ''' <summary>Sklad pro nedodane zbozi z prevodu chyb v dodavce (radek 90000001), -1 neni-li nastaven.</summary>
         Public Shared ReadOnly Property SkladNedodaneZbozi As Integer
             Get
-                Return Sklad(90000001)
+                Return Globalni.ID(90000001)
             End Get
         End Property
 
         ''' <summary>Sklad pro neobjednane zbozi (radek 90000002), -1 neni-li nastaven.</summary>
         Public Shared ReadOnly Property SkladNeobjednaneZbozi As Integer
             Get
-                Return Sklad(90000002)
+                Return Globalni.ID(90000002)
             End Get
         End Property
 
         ''' <summary>Sklad pro poskozene zbozi (radek 90000003), -1 neni-li nastaven.</summary>
         Public Shared ReadOnly Property SkladPoskozeneZbozi As Integer
             Get
-                Return Sklad(90000003)
+                Return Globalni.ID(90000003)
             End Get
         End Property
-
-        Private Shared Function Sklad(ByVal ID As Integer) As Integer
-            Dim Hodnota As Integer = CInt(Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", ID) & ""))
-            Return If(Hodnota > 0, Hodnota, -1)
-        End Function
 
         ''' <summary>Adresa provozovny IDProvozovna je stejna jako adresa sidla (PROVOZOVNY.ADR_JakoSidlo).</summary>
         Public Shared Function AdresaProvozovnyStejnaJakoSidlo(ByVal IDProvozovna As Integer) As Boolean
@@ -70,14 +65,14 @@ Namespace Setting
         ''' <summary>Po prijmu dokladu na sklad nabidnout prevod chyb v dodavce (radek 90000004 = 1).</summary>
         Public Shared ReadOnly Property NabizetPrevodChybvDodavce As Boolean
             Get
-                Return Sklad(90000004) = 1
+                Return Globalni.CeleCislo(90000004) = 1
             End Get
         End Property
 
         ''' <summary>Prijem na sklad, ktery neni hlavni, je povolen (radek 90000005 = 1).</summary>
         Public Shared ReadOnly Property PovolitPrijemNaVedlejsiSklady As Boolean
             Get
-                Return Sklad(90000005) = 1
+                Return Globalni.CeleCislo(90000005) = 1
             End Get
         End Property
 

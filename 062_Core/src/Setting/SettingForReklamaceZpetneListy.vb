@@ -9,7 +9,7 @@ Public Class SettingForReklamaceZpetneListy
     ''' </summary>
     Public Shared ReadOnly Property RCPravidloProOdkup As Integer
         Get
-            Dim v As String = Global.Core.NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 100027001) & ""
+            Dim v As String = Globalni.Text(100027001)
             If v = "" Then Return -1
             Return CInt(Val(v))
         End Get

@@ -65,14 +65,14 @@ Public Class SettingForSkladProdukty
     ''' <summary>Typ umisteni ve skladu IDSklad (radek 70000001, spolecny vsem skladum).</summary>
     Public Shared Overloads ReadOnly Property TypUmisteniVeSkladu(ByVal IDSklad As Integer) As TypyUmisteniVeSkladu
         Get
-            Return CType(CInt(Val(Value(70000001))), TypyUmisteniVeSkladu)
+            Return CType(Globalni.CeleCislo(70000001), TypyUmisteniVeSkladu)
         End Get
     End Property
 
     ''' <summary>Uroven pozic ve skladu IDSklad (radek 70000003: 2 = skupiny, jinak karty).</summary>
     Public Shared ReadOnly Property LocationLevel(ByVal IDSklad As Integer) As WHLocationLevel
         Get
-            Return If(Val(Value(70000003)) = WHLocationLevel.WHGroup, WHLocationLevel.WHGroup, WHLocationLevel.WHCard)
+            Return If(Globalni.Cislo(70000003) = WHLocationLevel.WHGroup, WHLocationLevel.WHGroup, WHLocationLevel.WHCard)
         End Get
     End Property
 
@@ -86,26 +86,21 @@ Public Class SettingForSkladProdukty
     ''' <summary>Primarni dodavatel skladu (radek 70000004), -1 kdyz neni nastaven.</summary>
     Public Shared ReadOnly Property IDDodavatelPrimarni As Integer
         Get
-            Dim ID As Integer = CInt(Val(Value(70000004)))
-            Return If(ID > 0, ID, -1)
+            Return Globalni.ID(70000004)
         End Get
     End Property
 
     ''' <summary>Nakupni cena 2 (SKLAD_Produkty.Cena_Nakupni2) ma prednost pred nakupni cenou, je-li kladna (radek 70000140, 0/1).</summary>
     Public Shared ReadOnly Property PouzivatNakupniCenu2 As Boolean
         Get
-            Return Value(70000140) = "1"
+            Return Trim(Globalni.Text(70000140)) = "1"
         End Get
     End Property
-
-    Private Shared Function Value(ByVal ID As Integer) As String
-        Return Trim(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", ID) & "")
-    End Function
 
     ''' <summary>Prepis cen produktu skladem pri prepoctu ceniku (radek 200013003).</summary>
     Public Shared ReadOnly Property PrepisovatCenySkladem() As Boolean
         Get
-            Return Val(Value(200013003)) = 1
+            Return Globalni.Priznak(200013003)
         End Get
     End Property
 
@@ -116,10 +111,7 @@ Public Class SettingForSkladProdukty
     Public Shared Overloads Property PravidloReferencniCenySkupiny(ByVal Level As Core.Shared.NETCore.Ceny.Enums.RefferencePriceLevel) As Integer
         Get
             If Level <= Core.Shared.NETCore.Ceny.Enums.RefferencePriceLevel.GroupLevel1 Then Return PravidloReferencniCenySkupiny
-            Dim cmScl As New SqlClient.SqlCommand("SELECT SET_VALUE from Z_SYSTEM_GLOBAL_SETTING where SET_ID=@ID", Core.Shared.Database.Connection)
-            cmScl.Parameters.AddWithValue("@ID", 105000 + CInt(Level))
-            Dim Vysledek As Integer = Val(cmScl.ExecuteScalar & "")
-            Core.Shared.Database.Close(cmScl)
+            Dim Vysledek As Integer = Globalni.CeleCislo(105000 + CInt(Level))
             Return If(Vysledek = 0, -1, Vysledek)
         End Get
         Set(value As Integer)
@@ -127,25 +119,21 @@ Public Class SettingForSkladProdukty
                 PravidloReferencniCenySkupiny = value
                 Return
             End If
-            Dim cmScl As New SqlClient.SqlCommand("DELETE Z_SYSTEM_GLOBAL_SETTING where SET_ID=@ID; INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (@ID, @Value)", Core.Shared.Database.Connection)
-            cmScl.Parameters.AddWithValue("@ID", 105000 + CInt(Level))
-            cmScl.Parameters.AddWithValue("@Value", CStr(value))
-            cmScl.ExecuteNonQuery()
-            Core.Shared.Database.Close(cmScl)
+            Globalni.Zapsat(105000 + CInt(Level), value)
         End Set
     End Property
 
     ''' <summary>Vytistena vydejka se uzamkne proti zmenam (radek 200013060 = 1).</summary>
     Public Shared ReadOnly Property UzamknoutDokladPoTisku() As Boolean
         Get
-            Return Val(Value(200013060)) = 1
+            Return Globalni.Priznak(200013060)
         End Get
     End Property
 
     ''' <summary>Nova skupina (022 frmAddGroup_Fast) musi mit dodavatele, jeho objednaci cislo a kartu produktu (radek 100150).</summary>
     Public Shared ReadOnly Property VyzadovatObjednaciCislo() As Boolean
         Get
-            Return Val(Value(100150)) = 1
+            Return Globalni.Priznak(100150)
         End Get
     End Property
 End Class

@@ -8,7 +8,7 @@ Public Class SettingForStatistics
     ''' </summary>
     Public Shared ReadOnly Property ShowSpecialStatisticSalesOfGoodsPL() As Boolean
         Get
-            Return Val(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", 300041001) & "") = 1
+            Return Globalni.Priznak(300041001)
         End Get
     End Property
 End Class

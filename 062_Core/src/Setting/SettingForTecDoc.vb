@@ -7,44 +7,39 @@ Namespace Setting
 Public Class SettingForTecDoc
     Public Shared ReadOnly Property Provider() As Integer
         Get
-            Return CInt(Val(Value(100002001, "0")))
+            Return Globalni.CeleCislo(100002001, "0")
         End Get
     End Property
 
     Public Shared ReadOnly Property Lang() As String
         Get
-            Return Value(100002002, "cz")
+            Return Globalni.Text(100002002, "cz")
         End Get
     End Property
 
     Public Shared ReadOnly Property Country() As String
         Get
-            Return Value(100002003, "cz")
+            Return Globalni.Text(100002003, "cz")
         End Get
     End Property
 
     Public Shared ReadOnly Property CountryGroup() As String
         Get
-            Return Value(100002004, "")
+            Return Globalni.Text(100002004, "")
         End Get
     End Property
 
     ''' <summary>Adresa sluzby katalogu; prazdna znamena vychozi koncovy bod.</summary>
     Public Shared ReadOnly Property IxlezaCustomURL() As String
         Get
-            Return Value(100002005, "")
+            Return Globalni.Text(100002005, "")
         End Get
     End Property
 
     Public Shared ReadOnly Property UseTecDocInsideInformationSystem() As Boolean
         Get
-            Return Val(Value(100002006, "1")) = 1
+            Return Globalni.Priznak(100002006, "1")
         End Get
     End Property
-
-    Private Shared Function Value(ByVal SetID As Integer, ByVal DefaultValue As String) As String
-        Core.[Shared].Service.VerifySetID(SetID, DefaultValue)
-        Return Trim(NETCore.Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WITH (NOLOCK) WHERE SET_ID=@ID", "@ID", SetID) & "")
-    End Function
 End Class
 End Namespace

@@ -31,20 +31,15 @@ Public Class frmNastaveni
 
     ''' <summary>Cislo nastaveni je povinne a jedinecne.</summary>
     Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
-        If h("SET_ID") Is DBNull.Value Then
-            Ixleza.Controls.UI.MsgboxTranslated("Není zadáno číslo nastavení.", MsgBoxStyle.Exclamation, Me.Text, "")
-            Return False
+        If h("SET_ID") IsNot DBNull.Value Then
+            h("SET_ID") = CInt(h("SET_ID"))
+            If CInt(Prikaz("SELECT count(*) FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@p0 AND ID<>@p1", h("SET_ID"), ID)) > 0 Then
+                Ixleza.Controls.UI.MsgboxTranslated("Nastavení " & h("SET_ID") & " již existuje.", MsgBoxStyle.Exclamation, Me.Text, "")
+                Return False
+            End If
         End If
-        If CInt(Prikaz("SELECT count(*) FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@p0 AND ID<>@p1", CInt(h("SET_ID")), ID)) > 0 Then
-            Ixleza.Controls.UI.MsgboxTranslated("Nastavení " & CInt(h("SET_ID")) & " již existuje.", MsgBoxStyle.Exclamation, Me.Text, "")
-            Return False
-        End If
-        If ID = 0 Then
-            Prikaz("INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE, SET_VALUE_N) VALUES (@p0, @p1, @p2)", CInt(h("SET_ID")), h("SET_VALUE"), h("SET_VALUE_N"))
-        Else
-            Prikaz("UPDATE Z_SYSTEM_GLOBAL_SETTING SET SET_ID=@p0, SET_VALUE=@p1, SET_VALUE_N=@p2 WHERE ID=@p3", CInt(h("SET_ID")), h("SET_VALUE"), h("SET_VALUE_N"), ID)
-        End If
-        Return True
+        Return Zapis(ID, h, "SET_ID", "Není zadáno číslo nastavení.", "INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE, SET_VALUE_N) VALUES (@p0, @p1, @p2)",
+                     "UPDATE Z_SYSTEM_GLOBAL_SETTING SET SET_ID=@p0, SET_VALUE=@p1, SET_VALUE_N=@p2 WHERE ID=@p3", "SET_ID", "SET_VALUE", "SET_VALUE_N")
     End Function
 
     Protected Overrides Sub Odstranit(ByVal ID As Integer)

@@ -15,13 +15,7 @@ Public Class sctlAutomatickePolozky
     End Sub
 
     Public Sub Nacist()
-        Dim cm As New SqlCommand("SELECT ID, ID_Produkt, Mnozstvi, Popis FROM SYSTEM_Kontakty_AutomatickePolozky WHERE ID_Kontakt=@ID", NETCore.Database.Connection)
-        cm.Parameters.AddWithValue("@ID", i_ID_Kontakt)
-        Dim dt As New DataTable
-        Using da As New SqlDataAdapter(cm)
-            da.Fill(dt)
-        End Using
-        Grd.DataSource = dt
+        Grd.DataSource = NETCore.Database.Tabulka("SELECT ID, ID_Produkt, Mnozstvi, Popis FROM SYSTEM_Kontakty_AutomatickePolozky WHERE ID_Kontakt=@ID", "@ID", i_ID_Kontakt)
     End Sub
 
 End Class

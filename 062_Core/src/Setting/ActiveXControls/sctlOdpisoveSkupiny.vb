@@ -13,12 +13,7 @@ Public Class sctlOdpisoveSkupiny
     Public Sub New()
         MyBase.New()
         Me.Controls.Add(Grd)
-        Dim cm As New SqlCommand("SELECT ID, Nazev, DelkaOdpisu, SazbaPrvniRok, SazbaDalsiRok, SazbaZvysenaCena, KoefPrvniRok, KoefDalsiRok FROM MAJETEK_OdpisoveSkupiny ORDER BY Nazev", NETCore.Database.Connection)
-        Dim dt As New DataTable
-        Using da As New SqlDataAdapter(cm)
-            da.Fill(dt)
-        End Using
-        Grd.DataSource = dt
+        Grd.DataSource = NETCore.Database.Tabulka("SELECT ID, Nazev, DelkaOdpisu, SazbaPrvniRok, SazbaDalsiRok, SazbaZvysenaCena, KoefPrvniRok, KoefDalsiRok FROM MAJETEK_OdpisoveSkupiny ORDER BY Nazev")
     End Sub
 
     Private Sub Grd_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Grd.SelectionChanged
