@@ -15,52 +15,40 @@ Public Class Reklamace
         End Get
     End Property
 
-    Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Return Database.Scalar("SELECT " & Sloupec & " FROM REKLAMACE WITH (NOLOCK) WHERE ID=@ID", "@ID", ID)
-    End Function
-
-    Private Shared Sub Nastav(ByVal Sloupec As String, ByVal ID As Integer, ByVal Value As Object)
-        Database.Execute("UPDATE REKLAMACE SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
-    End Sub
-
-    Private Shared Function Cislo(ByVal Sloupec As String, ByVal ID As Integer) As Integer
-        Dim v As Object = Hodnota(Sloupec, ID)
-        If v Is Nothing OrElse IsDBNull(v) Then Return -1
-        Return CInt(Val(v & ""))
-    End Function
+    Private Const Cteni As String = "REKLAMACE WITH (NOLOCK)"
 
     ''' <summary>Vydejka (vratka od zakaznika), kterou byla reklamovana polozka prijata na reklamacni sklad; -1 zadna.</summary>
     Public Shared Property IDVydejky(ByVal ID As Integer) As Integer
         Get
-            Return Cislo("ID_Vydejka", ID)
+            Return Database.UdajID(Cteni, "ID_Vydejka", ID)
         End Get
         Set(ByVal value As Integer)
-            Nastav("ID_Vydejka", ID, value)
+            Database.ZapsatUdaj("REKLAMACE", "ID_Vydejka", ID, value)
         End Set
     End Property
 
     ''' <summary>Dobropis vystaveny zakaznikovi za reklamaci (RS_Dobropis_ID); -1 zadny.</summary>
     Public Shared Property IDDobropis(ByVal ID As Integer) As Integer
         Get
-            Return Cislo("RS_Dobropis_ID", ID)
+            Return Database.UdajID(Cteni, "RS_Dobropis_ID", ID)
         End Get
         Set(ByVal value As Integer)
-            Nastav("RS_Dobropis_ID", ID, value)
+            Database.ZapsatUdaj("REKLAMACE", "RS_Dobropis_ID", ID, value)
         End Set
     End Property
 
     ''' <summary>Puvodni doklad reklamovane polozky (ID_Doklad, jinak doklad polozky ID_Polozka_Doklad); -1 zadny.</summary>
     Public Shared Function IDOriginDocument(ByVal ID As Integer) As Integer
-        Dim IDDoklad As Integer = Cislo("ID_Doklad", ID)
+        Dim IDDoklad As Integer = Database.UdajID(Cteni, "ID_Doklad", ID)
         If IDDoklad > 0 Then Return IDDoklad
-        Dim IDPolozka As Integer = Cislo("ID_Polozka_Doklad", ID)
+        Dim IDPolozka As Integer = Database.UdajID(Cteni, "ID_Polozka_Doklad", ID)
         If IDPolozka > 0 Then Return Doklady.Vydane.Polozka.IDDoklad(IDPolozka)
         Return -1
     End Function
 
     ''' <summary>Reklamovane mnozstvi.</summary>
     Public Shared Function Mnozstvi(ByVal ID As Integer) As Double
-        Return Database.cSysnum(Hodnota("Mnozstvi", ID) & "")
+        Return Database.cSysnum(Database.Udaj(Cteni, "Mnozstvi", ID) & "")
     End Function
 
     ''' <summary>

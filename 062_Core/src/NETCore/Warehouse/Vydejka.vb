@@ -66,7 +66,7 @@ Public Class Vydejka
         Return CInt(Val(Core.NETCore.Database.Scalar("SELECT isnull(ID_Mena_Cizi, 0) FROM DOKLADY_Prijemky WHERE ID=@ID", "@ID", ID) & ""))
     End Function
     Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Return Database.Scalar("SELECT " & Sloupec & " FROM DOKLADY_Prijemky WHERE ID=@ID", "@ID", ID)
+        Return Database.Udaj("DOKLADY_Prijemky", Sloupec, ID)
     End Function
 
     ''' <summary>Sklad vydejky (DOKLADY_Prijemky.ID_Sklad).</summary>
@@ -155,12 +155,11 @@ Public Class Vydejka
 
     ''' <summary>Hodnota sloupce Nazev vydejky ID (nazev jen z clenu teto tridy); bez hodnoty Vychozi.</summary>
     Private Shared Function Sloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Vychozi As Object) As Object
-        Dim r As Object = Hodnota(Nazev, ID)
-        Return If(r Is Nothing OrElse IsDBNull(r), Vychozi, r)
+        Return Database.Udaj("DOKLADY_Prijemky", Nazev, ID, Vychozi)
     End Function
 
     Private Shared Sub ZapsatSloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Hodnota As Object)
-        Database.Execute("UPDATE DOKLADY_Prijemky SET " & Nazev & "=@H WHERE ID=@ID", "@H", Hodnota, "@ID", ID)
+        Database.ZapsatUdaj("DOKLADY_Prijemky", Nazev, ID, Hodnota)
     End Sub
 
     ''' <summary>
@@ -171,14 +170,8 @@ Public Class Vydejka
     Public Shared Function Storno(ByVal ID As Integer, ByVal Duvod As String, ByVal VratitNaSklad As Boolean) As Boolean
         If Database.Execute("UPDATE DOKLADY_Prijemky SET Je_Storno=1, Je_Storno_Datum=getdate(), Je_Storno_Uzivatel=@U, Je_Storno_Duvod=@Duvod WHERE ID=@ID AND isnull(Je_Storno,0)=0", "@U", CurrentConnection.mdCurrent.User.ID, "@Duvod", Duvod & "", "@ID", ID) < 1 Then Return False
         If VratitNaSklad Then
-            Dim cv As New SqlCommand("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@ID AND P.ID_SkladKarta=SKLAD_Karty.ID),0) " &
-                                     "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID)", Database.Connection)
-            Try
-                cv.Parameters.AddWithValue("@ID", ID)
-                cv.ExecuteNonQuery()
-            Finally
-                Database.Close(cv)
-            End Try
+            Database.Execute("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@ID AND P.ID_SkladKarta=SKLAD_Karty.ID),0) " &
+                             "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID)", "@ID", ID)
         End If
         Return True
     End Function
@@ -214,16 +207,9 @@ Public Class Vydejka
     ''' a soucet jeho bonusovych bodu (SYSTEM_Kontakty_BonusPoints).
     ''' </summary>
     Public Shared Sub UlozitDoVydejkyAktualniStavPohledavekaBonusovychBodu(ByVal ID As Integer)
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Prijemky SET " &
-                                 "StavPohledavek=(SELECT isnull(sum(isnull(D.Castka,0) - isnull((SELECT sum(U.Castka) FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=D.ID),0)),0) FROM DOKLADY D WHERE D.ID_Kontakt=DOKLADY_Prijemky.ID_Dodavatel AND D.ID_TypDokladu=@Typ AND isnull(D.Je_Storno,0)=0), " &
-                                 "StavBonusovychBodu=(SELECT isnull(sum(B.Points),0) FROM SYSTEM_Kontakty_BonusPoints B WHERE B.ID_Partner=DOKLADY_Prijemky.ID_Dodavatel) WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Typ", CInt(Doklady.Vydane.Enums.Typy.Vydane))
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY_Prijemky SET " &
+                         "StavPohledavek=(SELECT isnull(sum(isnull(D.Castka,0) - isnull((SELECT sum(U.Castka) FROM DOKLADY_Uhrady U WHERE U.ID_Doklad=D.ID),0)),0) FROM DOKLADY D WHERE D.ID_Kontakt=DOKLADY_Prijemky.ID_Dodavatel AND D.ID_TypDokladu=@Typ AND isnull(D.Je_Storno,0)=0), " &
+                         "StavBonusovychBodu=(SELECT isnull(sum(B.Points),0) FROM SYSTEM_Kontakty_BonusPoints B WHERE B.ID_Partner=DOKLADY_Prijemky.ID_Dodavatel) WHERE ID=@ID", "@Typ", CInt(Doklady.Vydane.Enums.Typy.Vydane), "@ID", ID)
     End Sub
 End Class
 End Namespace

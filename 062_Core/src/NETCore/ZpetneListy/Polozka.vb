@@ -1,32 +1,18 @@
-Imports System.Data.SqlClient
-
 Namespace NETCore.ZpetneListy
 ''' <summary>
 ''' Polozka zpetneho listu (VRACENKY_Polozky): vazby na skladove doklady a dobropis, reseni,
 ''' mnozstvi, stav.
 ''' </summary>
 Public Class Polozka
-    Friend Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Return Database.Scalar("SELECT " & Sloupec & " FROM VRACENKY_Polozky WITH (NOLOCK) WHERE ID=@ID", "@ID", ID)
-    End Function
-
-    Friend Shared Sub Nastav(ByVal Sloupec As String, ByVal ID As Integer, ByVal Value As Object)
-        Database.Execute("UPDATE VRACENKY_Polozky SET " & Sloupec & "=@Value WHERE ID=@ID", "@Value", Value, "@ID", ID)
-    End Sub
-
-    Private Shared Function Cislo(ByVal Sloupec As String, ByVal ID As Integer) As Integer
-        Dim v As Object = Hodnota(Sloupec, ID)
-        If v Is Nothing OrElse IsDBNull(v) Then Return -1
-        Return CInt(Val(v & ""))
-    End Function
+    Private Const Cteni As String = "VRACENKY_Polozky WITH (NOLOCK)"
 
     ''' <summary>Minusova vydejka (vratka), na niz byla polozka vracena na sklad; -1 zadna.</summary>
     Public Shared Property IDVydejka(ByVal ID As Integer) As Integer
         Get
-            Return Cislo("ID_Vydejka", ID)
+            Return Database.UdajID(Cteni, "ID_Vydejka", ID)
         End Get
         Set(ByVal value As Integer)
-            Nastav("ID_Vydejka", ID, value)
+            Database.ZapsatUdaj("VRACENKY_Polozky", "ID_Vydejka", ID, value)
             RefreshState(ID)
         End Set
     End Property
@@ -34,10 +20,10 @@ Public Class Polozka
     ''' <summary>Prijemka (odkup) polozky; -1 zadna.</summary>
     Public Shared Property IDPrijemka(ByVal ID As Integer) As Integer
         Get
-            Return Cislo("ID_Prijemka", ID)
+            Return Database.UdajID(Cteni, "ID_Prijemka", ID)
         End Get
         Set(ByVal value As Integer)
-            Nastav("ID_Prijemka", ID, value)
+            Database.ZapsatUdaj("VRACENKY_Polozky", "ID_Prijemka", ID, value)
             RefreshState(ID)
         End Set
     End Property
@@ -45,29 +31,29 @@ Public Class Polozka
     ''' <summary>Dobropis vystaveny zakaznikovi za polozku; -1 zadny.</summary>
     Public Shared Property IDDobropis(ByVal ID As Integer) As Integer
         Get
-            Return Cislo("RS_Dobropis_ID", ID)
+            Return Database.UdajID(Cteni, "RS_Dobropis_ID", ID)
         End Get
         Set(ByVal value As Integer)
-            Nastav("RS_Dobropis_ID", ID, value)
+            Database.ZapsatUdaj("VRACENKY_Polozky", "RS_Dobropis_ID", ID, value)
             RefreshState(ID)
         End Set
     End Property
 
     Public Shared Function IDReseni(ByVal ID As Integer) As Enums.Solution
-        Return CType(Cislo("ID_Reseni", ID), Enums.Solution)
+        Return CType(Database.UdajID(Cteni, "ID_Reseni", ID), Enums.Solution)
     End Function
 
     Public Shared Function IDProdukt(ByVal ID As Integer) As Integer
-        Return Cislo("ID_Produkt", ID)
+        Return Database.UdajID(Cteni, "ID_Produkt", ID)
     End Function
 
     Public Shared Function Mnozstvi(ByVal ID As Integer) As Double
-        Return Database.cSysnum(Hodnota("Mnozstvi", ID) & "")
+        Return Database.cSysnum(Database.Udaj(Cteni, "Mnozstvi", ID) & "")
     End Function
 
     ''' <summary>Spoluucast zakaznika v procentech (Kulance_Spoluucast).</summary>
     Public Shared Function ComplicityPercent(ByVal ID As Integer) As Double
-        Return Database.cSysnum(Hodnota("Kulance_Spoluucast", ID) & "")
+        Return Database.cSysnum(Database.Udaj(Cteni, "Kulance_Spoluucast", ID) & "")
     End Function
 
     ''' <summary>Datum skladoveho dokladu, jimz byla vracena polozka puvodne vydana; DBNull, kdyz neni.</summary>
@@ -79,7 +65,7 @@ Public Class Polozka
 
     ''' <summary>Zbozi polozky fyzicky doslo: datum prijeti zbozi je ted.</summary>
     Public Shared Sub FyzickyPrijato(ByVal ID As Integer)
-        Nastav("DT_PrijetiZbozi", ID, Now)
+        Database.ZapsatUdaj("VRACENKY_Polozky", "DT_PrijetiZbozi", ID, Now)
         RefreshState(ID)
     End Sub
 
@@ -97,15 +83,9 @@ Public Class Polozka
     ''' (reseni zvoleno a provedeno skladovym dokladem nebo dobropisem, nebo storno).
     ''' </summary>
     Public Shared Sub RefreshState(ByVal ID As Integer)
-        Dim cm As New SqlCommand("UPDATE VRACENKY_Polozky SET STAV_IDStav = CASE " &
-                                 "WHEN isnull(ID_Reseni,0)=5 OR (isnull(ID_Reseni,0)>0 AND (isnull(ID_Vydejka,-1)>0 OR isnull(ID_Prijemka,-1)>0 OR isnull(RS_Dobropis_ID,-1)>0)) THEN 3 " &
-                                 "WHEN isnull(CH_Posouzeno,0)=1 THEN 2 ELSE 1 END WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE VRACENKY_Polozky SET STAV_IDStav = CASE " &
+                         "WHEN isnull(ID_Reseni,0)=5 OR (isnull(ID_Reseni,0)>0 AND (isnull(ID_Vydejka,-1)>0 OR isnull(ID_Prijemka,-1)>0 OR isnull(RS_Dobropis_ID,-1)>0)) THEN 3 " &
+                         "WHEN isnull(CH_Posouzeno,0)=1 THEN 2 ELSE 1 END WHERE ID=@ID", "@ID", ID)
     End Sub
 End Class
 End Namespace

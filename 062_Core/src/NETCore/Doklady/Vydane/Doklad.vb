@@ -100,34 +100,24 @@ Public Class Doklad
         End Try
     End Function
 
-    Private Shared Function Hodnota(ByVal Sloupec As String, ByVal ID As Integer) As Object
-        Return Database.Scalar("SELECT " & Sloupec & " FROM DOKLADY WITH (NOLOCK) WHERE ID=@ID", "@ID", ID)
-    End Function
-
     ''' <summary>Cizi mena dokladu; -1, kdyz ji doklad nema nebo doklad neni.</summary>
     Public Shared Function IDMenaCizi(ByVal ID As Integer) As Integer
-        Dim v As Object = Hodnota("ID_Mena_Cizi", ID)
+        Dim v As Object = Sloupec(ID, "ID_Mena_Cizi")
         If v Is Nothing OrElse IsDBNull(v) OrElse CInt(v) < 1 Then Return -1
         Return CInt(v)
     End Function
 
     ''' <summary>Zda jsou ceny dokladu s dani (DOKLADY.TypCeny); nezadano = s dani.</summary>
     Public Shared Function TypCeny(ByVal ID As Integer) As Enums.TypCeny
-        Dim v As Integer = CInt(Val(Hodnota("TypCeny", ID) & ""))
+        Dim v As Integer = CInt(Val(Sloupec(ID, "TypCeny") & ""))
         If v = Enums.TypCeny.Bez_Dane Then Return Enums.TypCeny.Bez_Dane
         Return Enums.TypCeny.S_Dani
     End Function
 
     ''' <summary>Prepocte castku dokladu ze soucu jeho polozek.</summary>
     Public Shared Sub PrepocetDokladu(ByVal ID As Integer)
-        Dim cm As New SqlCommand("UPDATE DOKLADY SET Castka_Celkem = (SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID), " &
-                                 "Castka = (SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID) WHERE ID=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY SET Castka_Celkem = (SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID), " &
+                         "Castka = (SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID) WHERE ID=@ID", "@ID", ID)
     End Sub
 
     ''' <summary>
@@ -136,25 +126,11 @@ Public Class Doklad
     ''' cte editor dokladu.
     ''' </summary>
     Public Shared Function ZapsatNaSklad(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal Zpracovat As Boolean) As Boolean
-        Dim Polozky As New DataTable
-        Dim cm As New SqlCommand("SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@ID", ID)
-            Polozky.Load(cm.ExecuteReader)
-        Finally
-            Database.Close(cm)
-        End Try
+        Dim Polozky As DataTable = Database.Tabulka("SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", "@ID", ID)
         If Polozky.Rows.Count = 0 Then Return True
-        Dim IDPartner As Integer = CInt(Val(Hodnota("ID_Kontakt", ID) & ""))
+        Dim IDPartner As Integer = CInt(Val(Sloupec(ID, "ID_Kontakt") & ""))
         Dim IDVydejka As Integer = Warehouse.Vydejka.Create(Session, IDPartner, IDPartner, Warehouse.Enums.DruhVydeje.VratkaOdZakaznika, Session.IDSklad, False, -1)
-        cm = New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Prijemka=@Vydejka WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Vydejka", IDVydejka)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
+        Database.Execute("UPDATE DOKLADY_Polozky SET ID_Prijemka=@Vydejka WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", "@Vydejka", IDVydejka, "@ID", ID)
         Warehouse.Vydejka.IDDoklad(IDVydejka) = ID
         Return IDVydejka > 0
     End Function
@@ -210,13 +186,12 @@ Public Class Doklad
     End Property
 
     ''' <summary>Hodnota sloupce Nazev dokladu ID (nazev jen z clenu teto tridy); bez hodnoty Vychozi.</summary>
-    Private Shared Function Sloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Vychozi As Object) As Object
-        Dim r As Object = Hodnota(Nazev, ID)
-        Return If(r Is Nothing OrElse IsDBNull(r), Vychozi, r)
+    Private Shared Function Sloupec(ByVal ID As Integer, ByVal Nazev As String, Optional ByVal Vychozi As Object = Nothing) As Object
+        Return Database.Udaj("DOKLADY WITH (NOLOCK)", Nazev, ID, Vychozi)
     End Function
 
     Private Shared Sub ZapsatSloupec(ByVal ID As Integer, ByVal Nazev As String, ByVal Hodnota As Object)
-        Database.Execute("UPDATE DOKLADY SET " & Nazev & "=@H WHERE ID=@ID", "@H", Hodnota, "@ID", ID)
+        Database.ZapsatUdaj("DOKLADY", Nazev, ID, Hodnota)
     End Sub
 End Class
 End Namespace
