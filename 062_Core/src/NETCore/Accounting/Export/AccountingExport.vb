@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Text
 
 Namespace NETCore.Accounting.Export
@@ -46,15 +45,8 @@ Namespace NETCore.Accounting.Export
                     Case Config.Export.EXPORT_FOREIGN_DOC.Zahranicni : sql.Append(" AND isnull(D.Je_Zahranicni, 0) = 1")
                 End Select
                 sql.Append(" ORDER BY D.Datum, D.ID")
-                Dim dt As New DataTable("Doklady")
-                Using cmd As New SqlCommand(sql.ToString, Core.NETCore.Database.Connection)
-                    cmd.Parameters.AddWithValue("@Od", DateFrom.Date)
-                    cmd.Parameters.AddWithValue("@Do", DateTo.Date.AddDays(1))
-                    cmd.Parameters.AddWithValue("@Stredisko", IDStredisko)
-                    Using da As New SqlDataAdapter(cmd)
-                        da.Fill(dt)
-                    End Using
-                End Using
+                Dim dt As DataTable = Core.NETCore.Database.Tabulka(sql.ToString, "@Od", DateFrom.Date, "@Do", DateTo.Date.AddDays(1), "@Stredisko", IDStredisko)
+                dt.TableName = "Doklady"
                 Dim cancel As Boolean = False
                 RaiseEvent OnCheckCancel(cancel)
                 If cancel Then Return

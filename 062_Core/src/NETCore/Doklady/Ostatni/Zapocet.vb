@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Namespace NETCore.Doklady.Ostatni
 ''' <summary>
 ''' Zapocet (DOKLADY druhu Zapocet) a jeho doklady (DOKLADY_Zapocty): drzi rozhrani casti
@@ -24,17 +22,7 @@ Public Class Zapocet
     ''' kdyz byl smazan.
     ''' </summary>
     Public Shared Function Delete(ByVal ID As Integer) As Boolean
-        If Core.Periody.Overovani.Uzamceno(ID) Then
-            Ixleza.Controls.UI.MsgboxTranslated("Doklad se nachází v uzamčené účetní periodě a nelze jej odstranit.", MsgBoxStyle.Information, Nothing, "")
-            Return False
-        End If
-        If Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit vybraný zápočet?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Nothing, "") <> MsgBoxResult.Yes Then Return False
-        Using cn As SqlConnection = Database.Connection
-            Dim cm As New SqlCommand("DELETE FROM DOKLADY_Zapocty WHERE ID_Zapocet=@ID; DELETE FROM DOKLADY WHERE ID=@ID", cn)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
-        End Using
-        Return True
+        Return Factoring.Smazat(ID, "Opravdu odstranit vybraný zápočet?", "DELETE FROM DOKLADY_Zapocty WHERE ID_Zapocet=@ID")
     End Function
 
     ''' <summary>
@@ -48,19 +36,10 @@ Public Class Zapocet
             Dim CastkaCizi As Double = Math.Abs(UniversalController.Castka(IDDoklad).Castka_ZbyvaUhradit_Cizi)
             If Typ = Enums.TypDkl.Obligace Then CastkaCizi *= -1
             Dim Castka As Double = If(Core.Setting.SettingForMenaKurz.RateDivide, CastkaCizi / Hlavicka.Kurz, CastkaCizi * Hlavicka.Kurz)
-            Using cn As SqlConnection = Database.Connection
-                Dim cm As New SqlCommand("INSERT INTO DOKLADY_Zapocty (ID_Typ, ID_Zapocet, ID_Doklad, ID_Mena, ID_Mena_Cizi, Castka_Pouzita, Castka_Pouzita_Cizi, Kurz) " &
-                                         "VALUES (@Typ, @IDZapocet, @IDDoklad, @IDMena, @IDMenaCizi, @Castka, @CastkaCizi, @Kurz)", cn)
-                cm.Parameters.AddWithValue("@Typ", CInt(Typ))
-                cm.Parameters.AddWithValue("@IDZapocet", IDZapocet)
-                cm.Parameters.AddWithValue("@IDDoklad", IDDoklad)
-                cm.Parameters.AddWithValue("@IDMena", Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
-                cm.Parameters.AddWithValue("@IDMenaCizi", IDMenaCizi)
-                cm.Parameters.AddWithValue("@Castka", Castka)
-                cm.Parameters.AddWithValue("@CastkaCizi", CastkaCizi)
-                cm.Parameters.AddWithValue("@Kurz", Hlavicka.Kurz)
-                cm.ExecuteNonQuery()
-            End Using
+            Database.Execute("INSERT INTO DOKLADY_Zapocty (ID_Typ, ID_Zapocet, ID_Doklad, ID_Mena, ID_Mena_Cizi, Castka_Pouzita, Castka_Pouzita_Cizi, Kurz) " &
+                             "VALUES (@Typ, @IDZapocet, @IDDoklad, @IDMena, @IDMenaCizi, @Castka, @CastkaCizi, @Kurz)",
+                             "@Typ", CInt(Typ), "@IDZapocet", IDZapocet, "@IDDoklad", IDDoklad, "@IDMena", Core.Setting.SettingForMenaKurz.HlavniObchodniMena,
+                             "@IDMenaCizi", IDMenaCizi, "@Castka", Castka, "@CastkaCizi", CastkaCizi, "@Kurz", Hlavicka.Kurz)
         Next
     End Sub
 End Class

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Text
 
 Namespace NETCore.Partneri.Export
@@ -29,13 +28,8 @@ Namespace NETCore.Partneri.Export
                 RaiseEvent OnProgress(1, 1, "Export", 1, 0, "")
                 Dim sql As String = "SELECT P.ID, P.Kod_Zbozi, P.Popis FROM SKLAD_Produkty P WHERE (@Archiv = 1 OR isnull(P.Archivace, 0) = 0)"
                 If StorageOnly OrElse DocType = Config.Export.DOC_TYPES.Sklad Then sql &= " AND EXISTS (SELECT 1 FROM SKLAD_Karty K WHERE K.ID_Produkt = P.ID AND K.MJ_FIFO > 0)"
-                Dim dt As New DataTable("Produkty")
-                Using cmd As New SqlCommand(sql & " ORDER BY P.Kod_Zbozi", Core.NETCore.Database.Connection)
-                    cmd.Parameters.AddWithValue("@Archiv", If(Archive, 1, 0))
-                    Using da As New SqlDataAdapter(cmd)
-                        da.Fill(dt)
-                    End Using
-                End Using
+                Dim dt As DataTable = Core.NETCore.Database.Tabulka(sql & " ORDER BY P.Kod_Zbozi", "@Archiv", If(Archive, 1, 0))
+                dt.TableName = "Produkty"
                 Dim sb As New StringBuilder
                 For Each r As DataRow In dt.Rows
                     sb.AppendLine(String.Join(vbTab, r.ItemArray.Select(Function(x) x & "")))

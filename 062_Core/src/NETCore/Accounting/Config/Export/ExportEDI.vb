@@ -4,17 +4,7 @@ Namespace NETCore.Accounting.Config.Export
 
     ''' <summary>Nastavení exportu dokladů do jednoho účetního systému.</summary>
     Public Class ExportEDI
-        Inherits Core.NETCore.Common.Export.Config.ConfigurationExport
-
-        <Category("Export"), DisplayName("Formát")>
-        Public Property ExportFormat As EXPORT_FORMAT
-            Get
-                Return CType(GetNumber("ExportFormat"), EXPORT_FORMAT)
-            End Get
-            Set(value As EXPORT_FORMAT)
-                SetItem("ExportFormat", CInt(value))
-            End Set
-        End Property
+        Inherits Core.NETCore.Common.Export.Config.ConfigurationExport(Of EXPORT_FORMAT)
 
         <Category("Export"), DisplayName("Exportovat kontakty")>
         Public Property ExportContacts As EXPORT_CONTACTS
@@ -73,5 +63,28 @@ Namespace NETCore.Accounting.Config.Export
         End Function
 
     End Module
+
+End Namespace
+
+Namespace NETCore.Common.Export.Config
+
+    ''' <summary>
+    ''' Nastaveni exportu s formatem z vyctu TFormat: exporty do ucetnich systemu (Accounting) i ceniku
+    ''' partneru (Partneri) maji kazdy svuj vycet formatu.
+    ''' </summary>
+    Public Class ConfigurationExport(Of TFormat As Structure)
+        Inherits ConfigurationExport
+
+        <Category("Export"), DisplayName("Formát")>
+        Public Property ExportFormat As TFormat
+            Get
+                Return CType([Enum].ToObject(GetType(TFormat), GetNumber("ExportFormat")), TFormat)
+            End Get
+            Set(value As TFormat)
+                SetItem("ExportFormat", Convert.ToInt32(value))
+            End Set
+        End Property
+
+    End Class
 
 End Namespace

@@ -1,21 +1,8 @@
-Imports System.ComponentModel
-
 Namespace NETCore.Partneri.Config.Export
 
     ''' <summary>Nastavení exportu ceníku/skladu pro partnera.</summary>
     Public Class ExportEDI
-        Inherits Core.NETCore.Common.Export.Config.ConfigurationExport
-
-        <Category("Export"), DisplayName("Formát")>
-        Public Property ExportFormat As EXPORT_FORMAT
-            Get
-                Return CType(GetNumber("ExportFormat"), EXPORT_FORMAT)
-            End Get
-            Set(value As EXPORT_FORMAT)
-                SetItem("ExportFormat", CInt(value))
-            End Set
-        End Property
-
+        Inherits Core.NETCore.Common.Export.Config.ConfigurationExport(Of EXPORT_FORMAT)
     End Class
 
     ''' <summary>Nastavení exportu jednoho partnera (klíč = ID partnera).</summary>
