@@ -1,24 +1,17 @@
 ''' <summary>
-''' Popisek (LabelText) vedle tlacitka (ButtonText, siroke ButtonWidth); klepnuti na tlacitko vyvola
-''' OnButtonclick. ColorScheme barvi pozadi podle stavu (lightGreen hotovo, lightRed ceka).
+''' Popisek (LabelText) s tlacitkem (ButtonText); klepnuti na tlacitko vyvola OnButtonclick. Zaklad
+''' DescButtonHorizontal (tlacitko vlevo) a DescButtonVertical (tlacitko dole).
 ''' </summary>
-Public Class DescButtonHorizontal
+Public MustInherit Class DescButton
     Inherits UserControl
-
-    Public Enum ColorSchemes
-        Classic = 0
-        Orange = 1
-        lightGreen = 2
-        lightRed = 3
-    End Enum
 
     Public Event OnButtonclick()
 
     Private ReadOnly iLabel As New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleLeft}
-    Private ReadOnly iButton As New Button With {.Dock = DockStyle.Left, .Width = 100}
-    Private iScheme As ColorSchemes = ColorSchemes.Classic
+    Protected ReadOnly iButton As Button
 
-    Public Sub New()
+    Protected Sub New(ByVal Tlacitko As Button)
+        iButton = Tlacitko
         Controls.Add(iLabel)
         Controls.Add(iButton)
         AddHandler iButton.Click, Sub() RaiseEvent OnButtonclick()
@@ -42,6 +35,30 @@ Public Class DescButtonHorizontal
         End Set
     End Property
 
+    Public Property TextLabelAppearance As Infragistics.Win.Appearance
+
+End Class
+
+''' <summary>
+''' Popisek (LabelText) vedle tlacitka (ButtonText, siroke ButtonWidth); klepnuti na tlacitko vyvola
+''' OnButtonclick. ColorScheme barvi pozadi podle stavu (lightGreen hotovo, lightRed ceka).
+''' </summary>
+Public Class DescButtonHorizontal
+    Inherits DescButton
+
+    Public Enum ColorSchemes
+        Classic = 0
+        Orange = 1
+        lightGreen = 2
+        lightRed = 3
+    End Enum
+
+    Private iScheme As ColorSchemes = ColorSchemes.Classic
+
+    Public Sub New()
+        MyBase.New(New Button With {.Dock = DockStyle.Left, .Width = 100})
+    End Sub
+
     Public Property ButtonWidth As Integer
         Get
             Return iButton.Width
@@ -50,8 +67,6 @@ Public Class DescButtonHorizontal
             iButton.Width = value
         End Set
     End Property
-
-    Public Property TextLabelAppearance As Infragistics.Win.Appearance
 
     Public Property ColorScheme As ColorSchemes
         Get

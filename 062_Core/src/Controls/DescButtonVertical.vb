@@ -3,7 +3,7 @@
 ''' ColorScheme barvi pozadi podle vyznamu (Negative cervene, Info modre, White bile).
 ''' </summary>
 Public Class DescButtonVertical
-    Inherits UserControl
+    Inherits DescButton
 
     Public Enum ColorSchemes
         White = 0
@@ -13,35 +13,11 @@ Public Class DescButtonVertical
         Office2007Green = 3
     End Enum
 
-    Public Event OnButtonclick()
-
-    Private ReadOnly iLabel As New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleLeft}
-    Private ReadOnly iButton As New Button With {.Dock = DockStyle.Bottom, .Height = 42}
     Private iScheme As ColorSchemes = ColorSchemes.White
 
     Public Sub New()
-        Controls.Add(iLabel)
-        Controls.Add(iButton)
-        AddHandler iButton.Click, Sub() RaiseEvent OnButtonclick()
+        MyBase.New(New Button With {.Dock = DockStyle.Bottom, .Height = 42})
     End Sub
-
-    Public Property LabelText As String
-        Get
-            Return iLabel.Text
-        End Get
-        Set(value As String)
-            iLabel.Text = value
-        End Set
-    End Property
-
-    Public Property ButtonText As String
-        Get
-            Return iButton.Text
-        End Get
-        Set(value As String)
-            iButton.Text = value
-        End Set
-    End Property
 
     Public Property ButtonHeight As Integer
         Get
@@ -51,8 +27,6 @@ Public Class DescButtonVertical
             iButton.Height = value
         End Set
     End Property
-
-    Public Property TextLabelAppearance As Infragistics.Win.Appearance
 
     Public Property ColorScheme As ColorSchemes
         Get
