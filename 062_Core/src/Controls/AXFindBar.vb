@@ -150,11 +150,7 @@ Partial Public Class AXFindBar
             Cols.Add(Selected)
         End If
         If Cols.Count = 0 Then Return OrigQry
-        Dim Conds As New List(Of String)
-        For Each Col As String In Cols
-            Conds.Add("[" & Col & "] LIKE N'%" & Text.Replace("'", "''") & "%'")
-        Next
-        Return "SELECT * FROM (" & OrigQry & ") DTBL WHERE " & String.Join(" OR ", Conds)
+        Return "SELECT * FROM (" & OrigQry & ") DTBL WHERE " & IxlezaCaption.LikeCondition(Cols, "%" & Text & "%")
     End Function
 
     ''' <summary>

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class IxlezaCaption
-    Inherits System.Windows.Forms.UserControl
+    Inherits IxlezaCaptionBase
 
     'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -177,10 +177,7 @@ Partial Class IxlezaCaption
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents ImgCaption As Infragistics.Win.UltraWinEditors.UltraPictureBox
     Friend WithEvents PanelTexts As System.Windows.Forms.Panel
-    Friend WithEvents LblCaption As Ixleza.Controls.ILabel
-    Friend WithEvents LblDescription As Ixleza.Controls.ILabel
     Friend WithEvents PanelTools As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents TxtSearch As Ixleza.Controls.ITextEditor
     Friend WithEvents CboSearchMode As Infragistics.Win.UltraWinEditors.UltraComboEditor

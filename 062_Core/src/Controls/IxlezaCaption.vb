@@ -169,35 +169,6 @@ Partial Public Class IxlezaCaption
     End Function
 
 #Region "Vzhled"
-    Public Property AutoTranslate As Boolean = False
-
-    Public Property Caption As String
-        Get
-            Return LblCaption.Text
-        End Get
-        Set(ByVal value As String)
-            LblCaption.Text = value
-        End Set
-    End Property
-
-    Public Property Description As String
-        Get
-            Return LblDescription.Text
-        End Get
-        Set(ByVal value As String)
-            LblDescription.Text = value
-        End Set
-    End Property
-
-    Public Property Image As System.Drawing.Image
-        Get
-            Return CType(ImgCaption.Image, System.Drawing.Image)
-        End Get
-        Set(ByVal value As System.Drawing.Image)
-            ImgCaption.Image = value
-        End Set
-    End Property
-
     Private iViewCaption As Boolean = True
     Private iViewImage As Boolean = True
     Private iViewSearch As Boolean = True
@@ -509,7 +480,8 @@ Partial Public Class IxlezaCaption
         Return "SELECT * FROM (" & OrigQry & ") DTBL WHERE " & Cond
     End Function
 
-    Private Shared Function LikeCondition(ByVal Cols As List(Of String), ByVal Pattern As String) As String
+    ''' <summary>Podminka LIKE Pattern nad sloupci Cols spojena OR (i hledani AXFindBar).</summary>
+    Friend Shared Function LikeCondition(ByVal Cols As List(Of String), ByVal Pattern As String) As String
         Dim Conds As New List(Of String)
         For Each Col As String In Cols
             Conds.Add("[" & Col & "] LIKE N'" & Pattern.Replace("'", "''") & "'")
@@ -584,4 +556,45 @@ Partial Public Class IxlezaCaption
     End Sub
 #End Region
 
+End Class
+
+''' <summary>
+''' Obrazek, nadpis a popis zahlavi: zaklad IxlezaCaption (zahlavi seznamu) a IxlezaCaptionForm
+''' (zahlavi detailniho okna), ktere je kazdy rozmisti po svem.
+''' </summary>
+Public MustInherit Class IxlezaCaptionBase
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents ImgCaption As Infragistics.Win.UltraWinEditors.UltraPictureBox
+    Friend WithEvents LblCaption As Ixleza.Controls.ILabel
+    Friend WithEvents LblDescription As Ixleza.Controls.ILabel
+
+    Public Property AutoTranslate As Boolean = False
+
+    Public Property Caption As String
+        Get
+            Return LblCaption.Text
+        End Get
+        Set(ByVal value As String)
+            LblCaption.Text = value
+        End Set
+    End Property
+
+    Public Property Description As String
+        Get
+            Return LblDescription.Text
+        End Get
+        Set(ByVal value As String)
+            LblDescription.Text = value
+        End Set
+    End Property
+
+    Public Property Image As System.Drawing.Image
+        Get
+            Return CType(ImgCaption.Image, System.Drawing.Image)
+        End Get
+        Set(ByVal value As System.Drawing.Image)
+            ImgCaption.Image = value
+        End Set
+    End Property
 End Class

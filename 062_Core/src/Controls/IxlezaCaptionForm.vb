@@ -4,30 +4,16 @@
 ''' okno zavře.
 ''' </summary>
 Public Class IxlezaCaptionForm
-    Inherits System.Windows.Forms.UserControl
+    Inherits IxlezaCaptionBase
 
-    Private ImgCaption As New Infragistics.Win.UltraWinEditors.UltraPictureBox
-    Private LblCaption As New Ixleza.Controls.ILabel
-    Private LblDescription As New Ixleza.Controls.ILabel
-    Private WithEvents BtnOptions As New Ixleza.Controls.IStandardButton
-    Private WithEvents BtnBack As New Ixleza.Controls.IStandardButton
+    Private WithEvents BtnOptions As New Ixleza.Controls.IStandardButton With {.Dock = DockStyle.Right, .Width = 80, .Text = "Možnosti", .Visible = False}
+    Private WithEvents BtnBack As New Ixleza.Controls.IStandardButton With {.Dock = DockStyle.Left, .Width = 30, .Text = "<", .Visible = False}
 
     Public Sub New()
         MyBase.New()
-        ImgCaption.Dock = DockStyle.Left
-        ImgCaption.Width = 35
-        LblCaption.Dock = DockStyle.Left
-        LblCaption.Width = 220
-        LblCaption.Font = New Font("Tahoma", 11.0!, FontStyle.Bold)
-        LblDescription.Dock = DockStyle.Fill
-        BtnOptions.Dock = DockStyle.Right
-        BtnOptions.Width = 80
-        BtnOptions.Text = "Možnosti"
-        BtnOptions.Visible = False
-        BtnBack.Dock = DockStyle.Left
-        BtnBack.Width = 30
-        BtnBack.Text = "<"
-        BtnBack.Visible = False
+        ImgCaption = New Infragistics.Win.UltraWinEditors.UltraPictureBox With {.Dock = DockStyle.Left, .Width = 35}
+        LblCaption = New Ixleza.Controls.ILabel With {.Dock = DockStyle.Left, .Width = 220, .Font = New Font("Tahoma", 11.0!, FontStyle.Bold)}
+        LblDescription = New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill}
         Me.Controls.Add(LblDescription)
         Me.Controls.Add(LblCaption)
         Me.Controls.Add(ImgCaption)
@@ -36,35 +22,6 @@ Public Class IxlezaCaptionForm
         Me.BackColor = Color.White
         Me.Size = New Size(600, 35)
     End Sub
-
-    Public Property AutoTranslate As Boolean = False
-
-    Public Property Caption As String
-        Get
-            Return LblCaption.Text
-        End Get
-        Set(ByVal value As String)
-            LblCaption.Text = value
-        End Set
-    End Property
-
-    Public Property Description As String
-        Get
-            Return LblDescription.Text
-        End Get
-        Set(ByVal value As String)
-            LblDescription.Text = value
-        End Set
-    End Property
-
-    Public Property Image As System.Drawing.Image
-        Get
-            Return CType(ImgCaption.Image, System.Drawing.Image)
-        End Get
-        Set(ByVal value As System.Drawing.Image)
-            ImgCaption.Image = value
-        End Set
-    End Property
 
     Public Property ViewCaption As Boolean
         Get

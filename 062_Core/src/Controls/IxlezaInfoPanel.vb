@@ -38,25 +38,13 @@ Public Class IxlezaInfoPanel
     Public Event OnUnlockClick()
     Public Event OnDescClick()
 
-    Private LblCaption As New Ixleza.Controls.ILabel
-    Private WithEvents LblDescription As New Ixleza.Controls.ILabel
-    Private WithEvents BtnUnlock As New Ixleza.Controls.IStandardButton
-    Private WithEvents BtnClose As New Ixleza.Controls.IStandardButton
+    Private LblCaption As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Left, .Width = 160, .Font = New Font("Tahoma", 9.0!, FontStyle.Bold)}
+    Private WithEvents LblDescription As New Ixleza.Controls.ILabel With {.Dock = DockStyle.Fill}
+    Private WithEvents BtnUnlock As New Ixleza.Controls.IStandardButton With {.Dock = DockStyle.Right, .Width = 90, .Text = "Odemknout", .Visible = False}
+    Private WithEvents BtnClose As New Ixleza.Controls.IStandardButton With {.Dock = DockStyle.Right, .Width = 26, .Text = "X", .Visible = False}
 
     Public Sub New()
         MyBase.New()
-        LblCaption.Dock = DockStyle.Left
-        LblCaption.Width = 160
-        LblCaption.Font = New Font("Tahoma", 9.0!, FontStyle.Bold)
-        LblDescription.Dock = DockStyle.Fill
-        BtnUnlock.Dock = DockStyle.Right
-        BtnUnlock.Width = 90
-        BtnUnlock.Text = "Odemknout"
-        BtnUnlock.Visible = False
-        BtnClose.Dock = DockStyle.Right
-        BtnClose.Width = 26
-        BtnClose.Text = "X"
-        BtnClose.Visible = False
         Me.Controls.Add(LblDescription)
         Me.Controls.Add(LblCaption)
         Me.Controls.Add(BtnUnlock)
