@@ -6,7 +6,7 @@ Public Class FrmKurzovniListek
     Inherits SeznamTabulkyForm
 
     Public Sub New()
-        MyBase.New("Kurzovní lístek")
+        MyBase.New("Kurzovní lístek", Razeni:="Datum DESC, Mena")
         IxlezaCaption1.ViewDate = True
         IxlezaCaption1.AddSearchColumn("Měna", "Mena")
         IxlezaCaption1.AddDateColumn("Datum", "Datum")
@@ -15,12 +15,6 @@ Public Class FrmKurzovniListek
     Protected Overrides Function Dotaz() As String
         Return "SELECT K.ID, K.Datum, K.ID_Mena, M.Val_2 AS Mena, K.Kurz, K.Kurz_Mnozstvi FROM GLOBAL_KurzyMen K LEFT JOIN a_Ciselnik M ON M.ID=K.ID_Mena"
     End Function
-
-    Protected Overrides ReadOnly Property Razeni As String
-        Get
-            Return "Datum DESC, Mena"
-        End Get
-    End Property
 
     Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
         Return New List(Of EditorZaznamu.Pole) From {

@@ -6,7 +6,7 @@ Public Class FrmPrintLibrary
     Inherits SeznamTabulkyForm
 
     Public Sub New()
-        MyBase.New("Tiskové sestavy")
+        MyBase.New("Tiskové sestavy", Razeni:="ID_Skupina, SortIndex, ID")
         IxlezaCaption1.AddSearchColumn("Název", "Nazev")
         IxlezaCaption1.AddSearchColumn("Tiskárna", "Default_Printer")
     End Sub
@@ -14,12 +14,6 @@ Public Class FrmPrintLibrary
     Protected Overrides Function Dotaz() As String
         Return "SELECT ID, ID_Skupina, Nazev, SortIndex, Default_Printer, Copies FROM PRINT_Report"
     End Function
-
-    Protected Overrides ReadOnly Property Razeni As String
-        Get
-            Return "ID_Skupina, SortIndex, ID"
-        End Get
-    End Property
 
     Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
         Return New List(Of EditorZaznamu.Pole) From {

@@ -5,7 +5,7 @@ Public Class frmUzivateleRole
     Inherits SeznamTabulkyForm
 
     Public Sub New()
-        MyBase.New("Role uživatelů")
+        MyBase.New("Role uživatelů", Razeni:="Nazev")
         IxlezaCaption1.AddSearchColumn("Název", "Nazev")
         IxlezaCaption1.AddSearchColumn("Popis", "Popis")
     End Sub
@@ -13,12 +13,6 @@ Public Class frmUzivateleRole
     Protected Overrides Function Dotaz() As String
         Return "SELECT ID, Nazev, Popis FROM UZIVATELE_Role"
     End Function
-
-    Protected Overrides ReadOnly Property Razeni As String
-        Get
-            Return "Nazev"
-        End Get
-    End Property
 
     Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
         Return New List(Of EditorZaznamu.Pole) From {

@@ -14,8 +14,9 @@ Public MustInherit Class SeznamTabulkyForm
     Protected WithEvents BtnUpravit As New ToolStripButton("Upravit") With {.Name = "BtnUpravit"}
     Protected WithEvents BtnOdstranit As New ToolStripButton("Odstranit") With {.Name = "BtnOdstranit"}
 
-    Protected Sub New(ByVal Titulek As String, Optional ByVal Popis As String = "")
+    Protected Sub New(ByVal Titulek As String, Optional ByVal Popis As String = "", Optional ByVal Razeni As String = "ID")
         MyBase.New()
+        iRazeni = Razeni
         Me.Text = Titulek
         Me.Name = Me.GetType.Name
         Me.ClientSize = New Size(800, 500)
@@ -37,10 +38,12 @@ Public MustInherit Class SeznamTabulkyForm
     ''' <summary>SELECT seznamu se sloupcem ID, bez ORDER BY (hledani jej obali).</summary>
     Protected MustOverride Function Dotaz() As String
 
-    ''' <summary>Razeni seznamu (ORDER BY nad vysledkem hledani).</summary>
+    Private ReadOnly iRazeni As String
+
+    ''' <summary>Razeni seznamu (ORDER BY nad vysledkem hledani), jak ho dal konstruktor.</summary>
     Protected Overridable ReadOnly Property Razeni As String
         Get
-            Return "ID"
+            Return iRazeni
         End Get
     End Property
 

@@ -17,19 +17,13 @@ Public Class frmSezony
     Inherits SeznamTabulkyForm
 
     Public Sub New()
-        MyBase.New("Sezóny")
+        MyBase.New("Sezóny", Razeni:="FromMonth, FromDay")
         IxlezaCaption1.AddSearchColumn("Název", "Name")
     End Sub
 
     Protected Overrides Function Dotaz() As String
         Return "SELECT ID, Name, FromDay, FromMonth, ToDay, ToMonth FROM GLOBAL_CIS_Seasons"
     End Function
-
-    Protected Overrides ReadOnly Property Razeni As String
-        Get
-            Return "FromMonth, FromDay"
-        End Get
-    End Property
 
     Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
         Return New List(Of EditorZaznamu.Pole) From {New EditorZaznamu.Pole("Name", "Název"),

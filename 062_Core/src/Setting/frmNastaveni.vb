@@ -7,7 +7,7 @@ Public Class frmNastaveni
     Inherits SeznamTabulkyForm
 
     Public Sub New()
-        MyBase.New("Nastavení")
+        MyBase.New("Nastavení", Razeni:="SET_ID")
         IxlezaCaption1.AddSearchColumn("Hodnota", "SET_VALUE")
         IxlezaCaption1.AddSearchColumn("Hodnota N", "SET_VALUE_N")
     End Sub
@@ -15,12 +15,6 @@ Public Class frmNastaveni
     Protected Overrides Function Dotaz() As String
         Return "SELECT ID, SET_ID, SET_VALUE, SET_VALUE_N FROM Z_SYSTEM_GLOBAL_SETTING"
     End Function
-
-    Protected Overrides ReadOnly Property Razeni As String
-        Get
-            Return "SET_ID"
-        End Get
-    End Property
 
     Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
         Return New List(Of EditorZaznamu.Pole) From {

@@ -6,19 +6,13 @@ Public Class frmCenoveHladiny
     Inherits SeznamTabulkyForm
 
     Public Sub New()
-        MyBase.New("Cenové hladiny")
+        MyBase.New("Cenové hladiny", Razeni:="Nazev")
         IxlezaCaption1.AddSearchColumn("Název", "Nazev")
     End Sub
 
     Protected Overrides Function Dotaz() As String
         Return "SELECT ID, Nazev, SlevaProcenta, Referencni FROM GLOBAL_CenoveHladiny"
     End Function
-
-    Protected Overrides ReadOnly Property Razeni As String
-        Get
-            Return "Nazev"
-        End Get
-    End Property
 
     Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
         Return New List(Of EditorZaznamu.Pole) From {

@@ -7,7 +7,7 @@ Public Class frmChangeLog
     Inherits SeznamTabulkyForm
 
     Public Sub New()
-        MyBase.New("Záznam změn")
+        MyBase.New("Záznam změn", Razeni:="ID DESC")
         IxlezaCaption1.ViewDate = True
         IxlezaCaption1.AddSearchColumn("Popis", "Popis")
         IxlezaCaption1.AddSearchColumn("Uživatel", "Uzivatel")
@@ -22,12 +22,6 @@ Public Class frmChangeLog
                If(iIDRecord > 0, " WHERE L.RecordType=" & CInt(iRecordType) & " AND L.ID_Record=" & iIDRecord, "")
     End Function
 
-    Protected Overrides ReadOnly Property Razeni As String
-        Get
-            Return "ID DESC"
-        End Get
-    End Property
-
     Private Sub Grd_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles Grd.InitializeLayout
         With e.Layout.Bands(0)
             .Columns("ID").Hidden = True
@@ -40,7 +34,6 @@ Public Class frmChangeLog
             .Columns("NewValue").Header.Caption = "Nová hodnota"
         End With
     End Sub
-
 
     Private ReadOnly iRecordType As Enums.RecordTypes = Enums.RecordTypes.NotSet
     Private ReadOnly iIDRecord As Integer = -1

@@ -8,7 +8,7 @@ Public Class frmUserGroups
     Inherits SeznamTabulkyForm
 
     Public Sub New()
-        MyBase.New("Skupiny uživatelů")
+        MyBase.New("Skupiny uživatelů", Razeni:="Nazev")
         IxlezaCaption1.AddSearchColumn("Název", "Nazev")
     End Sub
 
@@ -17,12 +17,6 @@ Public Class frmUserGroups
                "(SELECT count(*) FROM UZIVATELE_Ucty M WHERE M.ID_Skupina=G.ID AND M.ID_Uzivatel IS NOT NULL) AS Clenu " &
                "FROM UZIVATELE_Ucty G WHERE G.ID_Uzivatel IS NULL"
     End Function
-
-    Protected Overrides ReadOnly Property Razeni As String
-        Get
-            Return "Nazev"
-        End Get
-    End Property
 
     Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
         Return New List(Of EditorZaznamu.Pole) From {

@@ -8,7 +8,7 @@ Public Class frmUsersList
     Inherits SeznamTabulkyForm
 
     Public Sub New()
-        MyBase.New("Uživatelé")
+        MyBase.New("Uživatelé", Razeni:="Prijmeni, Jmeno")
         IxlezaCaption1.AddSearchColumn("Příjmení", "Prijmeni")
         IxlezaCaption1.AddSearchColumn("Jméno", "Jmeno")
         IxlezaCaption1.AddSearchColumn("Přihlašovací jméno", "Login")
@@ -19,12 +19,6 @@ Public Class frmUsersList
                "FROM UZIVATELE U LEFT JOIN UZIVATELE_Ucty A ON A.ID_Uzivatel=U.ID LEFT JOIN UZIVATELE_Ucty S ON S.ID=A.ID_Skupina " &
                "WHERE isnull(U.Je_Uzivatel,0)=1 AND isnull(U.Archivace,0)=0 AND isnull(U.SystemHidden,0)=0"
     End Function
-
-    Protected Overrides ReadOnly Property Razeni As String
-        Get
-            Return "Prijmeni, Jmeno"
-        End Get
-    End Property
 
     Protected Overrides Function Pole() As List(Of EditorZaznamu.Pole)
         Return New List(Of EditorZaznamu.Pole) From {
