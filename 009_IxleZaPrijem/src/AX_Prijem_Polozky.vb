@@ -119,19 +119,12 @@ Public Class AX_Prijem_Polozky
     ''' </summary>
     Public Sub Pridat(ByVal Typ As Integer, ByVal DruhPohybu As Integer, ByVal SerioveCisla As Boolean)
         Dim ID As Integer = Core.NETCore.Database.NewID("DOKLADY_Polozky")
-        Dim cm As New SqlClient.SqlCommand("UPDATE DOKLADY_Polozky SET ID_Typ=@Typ, ID_Doklad=@Doklad, ID_DruhPohybu=@Pohyb, Kurz=@Kurz WHERE ID=@ID", Core.NETCore.Database.Connection)
         Try
-            cm.Parameters.AddWithValue("@Typ", Typ)
-            cm.Parameters.AddWithValue("@Doklad", iIDDoklad)
-            cm.Parameters.AddWithValue("@Pohyb", DruhPohybu)
-            cm.Parameters.AddWithValue("@Kurz", iKurz)
-            cm.Parameters.AddWithValue("@ID", ID)
-            cm.ExecuteNonQuery()
+            Core.NETCore.Database.Execute("UPDATE DOKLADY_Polozky SET ID_Typ=@Typ, ID_Doklad=@Doklad, ID_DruhPohybu=@Pohyb, Kurz=@Kurz WHERE ID=@ID",
+                                          "@Typ", Typ, "@Doklad", iIDDoklad, "@Pohyb", DruhPohybu, "@Kurz", iKurz, "@ID", ID)
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
             Exit Sub
-        Finally
-            Core.NETCore.Database.Close(cm)
         End Try
         Select Case Otevrit(ID, Typ, DruhPohybu, SerioveCisla, True)
             Case DialogResult.OK
