@@ -7,8 +7,7 @@ Partial Public Class Database
     ''' nad jednou tabulkou (doklad, vydejka, reklamace, polozka zpetneho listu).
     ''' </summary>
     Friend Shared Function Udaj(ByVal Tabulka As String, ByVal Sloupec As String, ByVal ID As Integer, Optional ByVal Vychozi As Object = Nothing) As Object
-        Dim v As Object = Scalar("SELECT " & Sloupec & " FROM " & Tabulka & " WHERE ID=@ID", "@ID", ID)
-        Return If(v Is Nothing OrElse IsDBNull(v), Vychozi, v)
+        Return If(Hodnota("SELECT " & Sloupec & " FROM " & Tabulka & " WHERE ID=@ID", "@ID", ID), Vychozi)
     End Function
 
     ''' <summary>Cele cislo sloupce (viz Udaj); NULL i zadny radek je -1.</summary>
