@@ -65,14 +65,15 @@ run_tests() {
   [ $rc -eq 0 ] || tail -n 30 "$IXLEZA_PG_DATA/sqlserver.log" 2>/dev/null || true
 }
 run_tests
-# A run that the runner's crash cut short runs once more, whole, on a database loaded afresh.
-if [ -z "$failed_tests" ] && [ $rc -ne 0 ] && ! grep -q "Finished: " "$last_log"; then
+# A run that the runner's crash cut short runs again, whole, on a database loaded afresh (twice at most).
+for retry in 1 2; do
+  [ -z "$failed_tests" ] && [ $rc -ne 0 ] && ! grep -q "Finished: " "$last_log" || break
   echo "The run did not finish; running it again on a fresh database"
   bash stubs/SqlServer/stop.sh >/dev/null 2>&1 || true
   rm -rf "$IXLEZA_PG_DATA"
   bash stubs/SqlServer/start.sh >/dev/null
   run_tests
-fi
+done
 # Up to twenty tests that failed once (seen on CI: rows of another query read on a connection) run again,
 # alone, on a database loaded afresh; a test that fails again fails the run.
 if [ $rc -ne 0 ] && [ -n "$failed_tests" ] && [ "$(wc -l <<<"$failed_tests")" -le 20 ]; then
