@@ -5,8 +5,9 @@ Imports IxleZa.Prijem
 
 ''' <summary>
 ''' 009's received documents on the SQL Server stand-in, through PCLDoklady as MapClasses hands it
-''' to Core: a received invoice made in frmAddDoklad, saved in its editor, reopened and found in
-''' PRIJATE_DOKL_SEZNAM; a supplier's delivery note edited and deleted from PRIJ_DOD_LIST.
+''' to Core: a received invoice made in frmAddDoklad on the dates it sets, saved in its editor,
+''' reopened and found in PRIJATE_DOKL_SEZNAM (a DUZP after the issue date refused); a supplier's
+''' delivery note edited and deleted from PRIJ_DOD_LIST.
 ''' </summary>
 <Collection("Start")>
 Public Class PrijemPrijateDokladyTests
@@ -47,8 +48,7 @@ Public Class PrijemPrijateDokladyTests
                             Sub(Dlg)
                                 Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboDruhDokladu").Value = 1
                                 Find(Of Ixleza.Controls.ITextEditor)(Dlg, "TxtCisloDokladu").Text = "FA-009-1"
-                                ' The issue date typed in; the date of taxable supply follows it.
-                                Find(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(Dlg, "DT_Vystaveni").Value = Date.Today
+                                ' The dates left as the window sets them.
                                 DirectCast(Dlg, Ixleza.Controls.NForm).ConfirmDialog()
                             End Sub,
                             Sub(Editor)
@@ -72,6 +72,23 @@ Public Class PrijemPrijateDokladyTests
             Dim R = Radek(Find(Of UltraGrid)(F, "Grd"), ID)
             Assert.Equal("FA-009-1", R.Cells("Cislo_Dokladu").Value.ToString)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub PRIJATE_DOKL_SEZNAM_DuzpAfterTheIssueDateIsRefused()
+        Dim ID As Integer = 0
+        Dim Texty = Dialogy(Sub() ID = Core.NETCore.Doklady.Prijate.Doklad.GetNew.Add(Core.NETCore.Doklady.Vydane.Enums.TypyPrijatychFaktur.Fakura, IDDodavatel),
+                            Sub(Dlg)
+                                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboDruhDokladu").Value = 1
+                                Find(Of Ixleza.Controls.ITextEditor)(Dlg, "TxtCisloDokladu").Text = "FA-009-2"
+                                Find(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(Dlg, "DT_DUZP").Value = Now.AddDays(1)
+                                DirectCast(Dlg, Ixleza.Controls.NForm).ConfirmDialog()
+                                Dlg.DialogResult = DialogResult.Cancel
+                            End Sub,
+                            Odpoved(DialogResult.OK))
+        Assert.Contains("Datum DUZP musí být menší nebo rovno datu vystavení.", String.Join(" ", Texty))
+        Assert.Equal(-1, ID)
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID_Kontakt=@ID", IDDodavatel)))
     End Sub
 
     <Fact>

@@ -53,7 +53,7 @@ Public Class frmAddDoklad
         Me.nm_Rok_Mesic.Value = Now.Year
 
         Me.DT_Vystaveni.Value = Now
-        Me.DT_DUZP.Value = Now
+        Me.DT_DUZP.Value = Me.DT_Vystaveni.Value
         Me.DT_Splatnost.Value = Now
         Me.DT_DPH.Value = Now
 
