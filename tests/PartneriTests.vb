@@ -174,6 +174,25 @@ Public Class PartneriTests
     End Sub
 
     <Fact>
+    Public Sub SeznamAll_NewCardClosedWithStornoLeavesNoPartnerAndAsksNothing()
+        Dim Posledni = CInt(Value("SELECT isnull(max(ID), 0) FROM SYSTEM_Kontakty"))
+        Dim Otazky As New List(Of String)
+        Using F As New frmPartneri
+            F.Show()
+            Application.DoEvents()
+            ClickTool(Toolbar(F, "IToolbar1"), "Add")
+            Dim Karta = Application.OpenForms.OfType(Of Karta_Sidlo).Last
+            Dialogs(Sub() Klik(Find(Of Control)(Karta, "btnCancel")),
+                    Sub(d)
+                        Otazky.Add(d.Text)
+                        d.DialogResult = DialogResult.No
+                    End Sub)
+        End Using
+        Assert.Empty(Otazky)
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty WHERE ID > @ID", Posledni)))
+    End Sub
+
+    <Fact>
     Public Sub KartaPartnera_ContactAddressAndBankAccountAddedOnIt()
         Dim P = NewPartner("Test 046 Karta")
         Dim Email = CInt(Sql("INSERT INTO a_Ciselnik (CiselnikID, Val_1) VALUES (31, N'Test 046 E-mail'); SELECT SCOPE_IDENTITY()"))

@@ -57,9 +57,10 @@ Public Class Partner
     ''' <summary>
     ''' Odstrani partnera. Nejde to, kdyz ma karta vyssi provereni (ID_Provereni) nez prihlaseny
     ''' uzivatel (supervisor smi vse), nebo kdyz se k ni vztahuji doklady, objednavky, karty zbozi
-    ''' ci provozovny. S Ask=True se nejdriv zepta uzivatele.
+    ''' ci provozovny. Na nic se nepta: seznamy se ptaji samy (Uplne=False), karty, ktere zahazuji
+    ''' novy zaznam, odstranuji partnera uplne (Uplne=True); radek zmizi v obou pripadech.
     ''' </summary>
-    Public Shared Function Delete(ByVal ID As Integer, ByVal Ask As Boolean) As DeleteResponse
+    Public Shared Function Delete(ByVal ID As Integer, ByVal Uplne As Boolean) As DeleteResponse
         Dim cm As New SqlCommand("", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", ID)
@@ -73,7 +74,6 @@ Public Class Partner
                              "(SELECT count(*) FROM SKLAD_Produkty WHERE ID_Dodavatel=@ID) + " &
                              "(SELECT count(*) FROM SYSTEM_Kontakty WHERE ID_Centraly=@ID AND ID<>@ID)"
             If CInt(cm.ExecuteScalar) > 0 Then Return DeleteResponse.UndeletableVazby
-            If Ask AndAlso Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit vybraný záznam?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Nothing, "") <> MsgBoxResult.Yes Then Return DeleteResponse.Cancelled
             cm.CommandText = "DELETE FROM SYSTEM_Kontakty WHERE ID=@ID"
             cm.ExecuteNonQuery()
             Return DeleteResponse.OK
