@@ -129,7 +129,7 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>The tool's click as the toolbar raises it (the stand-in's ToolClick).</summary>
-    Private Shared Sub ClickTool(Key As String)
+    Friend Shared Sub ClickTool(Key As String)
         Dim Bar = CType(GetType(MainForm).GetProperty("toolbarNavigation", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(MainWindow), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
         Dim Tool As Infragistics.Win.UltraWinToolbars.ToolBase = If(Bar.Tools.Exists(Key), Bar.Tools(Key), New Infragistics.Win.UltraWinToolbars.ButtonTool(Key))
         Bar.GetType.GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Tool})

@@ -82,6 +82,59 @@ Public Class SyncManagerTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A new database's base profile names no server: the window that the main window's tool opens
+    ''' reports the failed connect with the options and Start disabled, and its connection button
+    ''' opens frmConectionConfig, whose typed server, database, login and sync user connect (saved
+    ''' in the profile) and list the allowed supplier.
+    ''' </summary>
+    <Fact>
+    Public Sub TheConnectionButtonConnectsABaseProfileWithNoServer()
+        Dim Tag As String = Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim Central As Integer = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel_Zbozi, JeDodavatel_Zkratka) VALUES (@p0, 1, @p1); SELECT SCOPE_IDENTITY()", "Centrální " & Tag, "C" & Tag))
+        Value("INSERT INTO SYSTEM_Kontakty_AllowSupplier (ID_Customer, ID_Supplier, ID_Typ) VALUES (1, @p0, 0)", Central)
+        Dim Saved As Object = Value("SELECT Configuration FROM GLOBAL_CentralSyncConfiguration WHERE ID=-1")
+        Value("UPDATE GLOBAL_CentralSyncConfiguration SET IsDefault=0; UPDATE GLOBAL_CentralSyncConfiguration SET Configuration=NULL WHERE ID=-1")
+        Dim f As IxleZa._7.SyncManager.frmSyncManager = Nothing
+        Try
+            MainFormTests.ClickTool("SyncCentral")
+            f = Application.OpenForms.OfType(Of IxleZa._7.SyncManager.frmSyncManager).Last
+            Dim State = TestHelpers.Find(Of Control)(f, "lblStateInfo")
+            Dim Start = TestHelpers.Find(Of Control)(f, "btnStart")
+            WaitFor(Function() State.Text.StartsWith("Nelze se připojit k serveru: ."))
+            Assert.False(TestHelpers.Find(Of Control)(f, "tbSyncOptions").Enabled)
+            Assert.False(Start.Enabled)
+
+            Dim Answered As Boolean = False
+            Using Tick As New Timer With {.Interval = 100}
+                AddHandler Tick.Tick, Sub()
+                                          Dim Dlg = Application.OpenForms.OfType(Of IxleZa._7.SyncManager.frmConectionConfig).FirstOrDefault(Function(d) d.Modal AndAlso d.Visible)
+                                          If Dlg Is Nothing Then Return
+                                          Tick.Stop()
+                                          Answered = True
+                                          For Each Field In {({"txtDBServer", StandInConnectFile.Server}), ({"txtDBName", StandInConnectFile.Database}), ({"txtDBLogin", StandInConnectFile.Login}), ({"txtDBPwd", StandInConnectFile.Password}), ({"TxtLogin", "sync"}), ({"txtPwd", "sync"})}
+                                              TestHelpers.Find(Of Control)(Dlg, Field(0)).Text = Field(1)
+                                          Next
+                                          TestHelpers.Find(Of Infragistics.Win.Misc.UltraButton)(Dlg, "BtnOK").PerformClick()
+                                      End Sub
+                Tick.Start()
+                TestHelpers.Find(Of Infragistics.Win.Misc.UltraButton)(f, "btnConnectionConfig").PerformClick()
+            End Using
+            Assert.True(Answered)
+
+            Dim Suppliers = TestHelpers.Find(Of UltraListView)(f, "lstDodavatele")
+            WaitFor(Function() Suppliers.Items.Exists(CStr(Central)))
+            Assert.Equal("Připojeno k serveru:" & StandInConnectFile.Server & " ", State.Text)
+            Assert.True(Start.Enabled)
+            Assert.Equal(StandInConnectFile.Server, New Core.IxlezaSyncManagerConfiguration(-1).ConnectionSetting.Server)
+        Finally
+            If f IsNot Nothing Then f.Close() : f.Dispose()
+            ' The supplier this test made goes again and the base profile is as it was.
+            Value("DELETE FROM SYSTEM_Kontakty_AllowSupplier WHERE ID_Supplier=@p0; DELETE FROM SYSTEM_Kontakty WHERE ID=@p0", Central)
+            Value("UPDATE GLOBAL_CentralSyncConfiguration SET Configuration=@p0 WHERE ID=-1", Saved)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AnUnknownSyncUserIsNotRegistered()
         Dim c As New Core.IxlezaSyncManagerConfiguration(-1)

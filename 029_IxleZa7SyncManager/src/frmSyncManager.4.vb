@@ -17,11 +17,14 @@ Partial Public Class frmSyncManager
     ''' as a connected state and fill the lists.
     ''' </summary>
     Private Sub BGConnect_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGConnect.RunWorkerCompleted
-        ' These two controls come back for every result. The option tabs and the control panel are
+        ' The connection button (in the control panel) and the profiles come back for every
+        ' result, so a failed connect can be configured again. The option tabs and Start are
         ' enabled only on the success and load-error paths.
         btnConnectionConfig.Enabled = True
+        pnControl.Enabled = True
         tbProfiles.Enabled = True
         SetTlacitka()
+        btnStart.Enabled = False
         Select Case iConnectResult
             Case -1
                 lblStateInfo.Text = TranslateObject("UNIMESSAGE", "SyncUser", "Uživatel: ") & SyncMan.Configuration.ConnectionSetting.SyncServerLogin & " " & TranslateObject("UNIMESSAGE", "SyncNotRegisteredInCentralServer", "není v centrálním serveru registrován.")
@@ -175,15 +178,15 @@ Partial Public Class frmSyncManager
                     Database.Close(List_cm_Suppliers)
 
                 Catch ex As Exception
-                    ' On a loading error the panel turns red but the options are still enabled.
-                    ' Exit Sub skips the connected status and the second SetTlacitka, and the
-                    ' Finally block still runs first.
+                    ' On a loading error the panel turns red but the options and Start are still
+                    ' enabled. Exit Sub skips the connected status, and the Finally block still
+                    ' runs first.
                     lblStateInfo.Text = "Error: " & ex.Message.ToString
                     imgState.Image = My.Resources.Database_Online_32
                     pnStateInfo.Appearance.BackColor = Color.LavenderBlush
                     pnStateInfo.Appearance.BorderColor = Color.Crimson
                     tbSyncOptions.Enabled = True
-                    pnControl.Enabled = True
+                    SetTlacitka()
                     Exit Sub
                 Finally
                     iIsPopulatingList = False
