@@ -107,6 +107,47 @@ CREATE TABLE CROSS_Import (
 )
 GO
 
+-- The import's conversions of imported names, properties and manufacturers to the right ones
+-- (mdi's PrevedNazevSpravny, PrevedVlastnostSpravnou, PrevedVyrobce; Kontrola_Nazvy and
+-- Kontrola_Vyrobci save them).
+CREATE TABLE CROSS_PD_Nazvy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev_Original nvarchar(100) NULL,
+    Nazev_Spravny nvarchar(100) NULL
+)
+GO
+
+CREATE TABLE CROSS_PD_Vlastnosti (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Puvodni_Vlastnost nvarchar(100) NULL,
+    Spravna_Vlastnost nvarchar(100) NULL
+)
+GO
+
+CREATE TABLE CROSS_PD_Vyrobci (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Vyrobce_Puvodni nvarchar(100) NULL,
+    Vyrobce_Spravny nvarchar(100) NULL
+)
+GO
+
+-- Links of an OE number (ID_Parent) to an aftermarket number (ID_Child) (mdi's Save_SpojeniOemAfm).
+CREATE TABLE CROSS_Related (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Parent int NULL,
+    ID_Child int NULL,
+    ID_Import int NULL
+)
+GO
+
+-- Kinds of replacement that the import meets (mdi's Save_Nahrada_Typ).
+CREATE TABLE SKLAD_CIS_Nahrady (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL,
+    ID_Import int NULL
+)
+GO
+
 -- Manufacturer types: the manufacturer dialog preselects the third.
 SET IDENTITY_INSERT CROSS_CIS_TypyVyrobcu ON
 INSERT INTO CROSS_CIS_TypyVyrobcu (ID, Nazev) VALUES (1, N'Výrobce vozidel (OE)')

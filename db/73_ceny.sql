@@ -84,3 +84,23 @@ GO
 -- The right that PriceMgm, cenpreh and SKLAD_PRIORITA_DODAV check.
 INSERT INTO UZIVATELE_Opravneni_Seznam (ID, Nazev, ID_Level) VALUES (227, N'Správa cenové politiky', 1)
 GO
+
+-- The rows of a product import (ImportMOCProdukty): New marks the groups that the import found
+-- missing, which it exports as the differential database.
+CREATE TABLE IMPORT_KartySkupin (
+    ID_Import int NULL,
+    Kod_Zbozi nvarchar(50) NULL,
+    Kod_TecDoc nvarchar(50) NULL,
+    Znacka nvarchar(150) NULL,
+    Nazev nvarchar(100) NULL,
+    Sortiment nvarchar(100) NULL,
+    ProduktovaPodskupina nvarchar(100) NULL,
+    ProduktovaSkupina nvarchar(100) NULL,
+    Nazev2 nvarchar(250) NULL,
+    Poznamka nvarchar(250) NULL,
+    TecDocBrandID int NULL,
+    Cena_Nakupni float NULL,
+    Kod_Objednaci nvarchar(50) NULL,
+    New int NULL
+)
+GO

@@ -309,3 +309,10 @@ SELECT D.ID, D.ID_TypDokladu, D.ID_DruhDokladu, D.ID_Kontakt, D.Cislo_Dokladu, D
 FROM DOKLADY D
 GO
 
+-- FIFO links of an outgoing document item (ItemIDOut) to the incoming items it was taken from
+-- (ItemIDIn): ctlVratky's GetNakupInfo finds the purchase of a returned item through them.
+CREATE TABLE SKLAD_Karty_FIFO (
+    ItemIDIn int NULL,
+    ItemIDOut int NULL
+)
+GO

@@ -110,12 +110,13 @@ ALTER TABLE SKLAD_Kosik ADD
     Je_Poptavka int NULL
 GO
 
--- Suppliers of goods by name (the proposal's supplier list).
+-- Suppliers of goods by name (the proposal's supplier list) with their abbreviation (008's
+-- sub-cards of a product, Synaptic_Sklad_Podkarty).
 DROP VIEW std_NazevFirmy
 GO
 
 CREATE VIEW std_NazevFirmy AS
-SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev_Firmy, SYSTEM_KONTAKTY.JeDodavatel_Zbozi
+SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev_Firmy, SYSTEM_KONTAKTY.JeDodavatel_Zbozi, SYSTEM_KONTAKTY.JeDodavatel_Zkratka
 FROM SYSTEM_KONTAKTY
 GO
 

@@ -47,3 +47,20 @@ ALTER TABLE SKLAD_Produkty ADD
     ID_Typ int NULL,
     ID_Vytvoril int NULL
 GO
+
+-- The monthly closings of a stock card: stock, value, turnover and margin (ctlUzaverky; 041's
+-- frmUzaverkySkladuOld sums Hodnota per warehouse).
+CREATE TABLE SKLAD_Karty_Uzaverky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_SkladKarta int NULL,
+    ID_Sklad int NULL,
+    Rok int NULL,
+    Mesic int NULL,
+    Datum datetime NULL,
+    Mnozstvi float NULL,
+    Hodnota float NULL,
+    Obrat_Castka float NULL,
+    Obrat_Mnozstvi float NULL,
+    Marze float NULL
+)
+GO

@@ -90,3 +90,19 @@ CREATE TABLE SKLAD_Produkty_Akce_SPEC_Polozky (
     Cena float NULL
 )
 GO
+
+-- What a partner drew of an action's conditional items, per order, day or the whole action
+-- (038 NETCore.Marketing.CenoveAkce: GetActiveSpecItemsUsed, SetActionSpecStatus). The insert
+-- names no Vlozeno, which the reader needs: it is the time of the insert.
+CREATE TABLE SKLAD_Produkty_Akce_SPEC_Cerpani (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Partner int NULL,
+    ID_Akce int NULL,
+    ID_Spec int NULL,
+    ID_Order int NULL,
+    Vlozeno datetime NULL DEFAULT getdate(),
+    Prijato int NULL,
+    Odmitnuto int NULL,
+    DocasnyZaznam int NULL
+)
+GO
