@@ -4,7 +4,8 @@
 
 CREATE TABLE PROJECT (
     ID int IDENTITY(1,1) PRIMARY KEY,
-    Name nvarchar(100) NULL
+    Name nvarchar(100) NULL,
+    DateStart datetime NULL
 )
 GO
 
@@ -214,4 +215,28 @@ GO
 
 -- Services that a task's product item picks (Core's Polozka_Sluzba).
 ALTER TABLE SKLAD_Produkty ADD Je_Sluzba int NULL;
+GO
+
+-- The project module's own users (ProjectUsers.LogIn: login, password, contact and rights) and
+-- whose tasks a user also sees (ProjectCore.GetTaskRelatedUsers, ProjectInformations).
+CREATE TABLE PROJECT_Resources (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Login nvarchar(50) NULL,
+    Password nvarchar(50) NULL,
+    Name nvarchar(100) NULL,
+    Email nvarchar(100) NULL,
+    Phone nvarchar(50) NULL,
+    Allow_Projects int NULL,
+    Allow_TaskManager int NULL,
+    Allow_Charts int NULL,
+    Allow_Setting int NULL,
+    Allow_Users int NULL
+)
+GO
+
+CREATE TABLE PROJECT_Resources_Allow (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDResource int NULL,
+    IDResourceAllowed int NULL
+)
 GO

@@ -68,10 +68,20 @@ CREATE TABLE PERSONALISTIKA_VystrahyPochvaly (
 )
 GO
 
--- Superior positions of the organisation (PracovniVykazy.Fncs.FillZamestnanciTree).
+-- Superior positions of the organisation (PracovniVykazy.Fncs.FillZamestnanciTree), with their
+-- names, departments and levels as the employment's function list shows them (frmPracovniPomer).
 CREATE TABLE ORGANIZACNISTRUKTURA_Funkce (
     ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Parent int NULL
+    ID_Parent int NULL,
+    Nazev nvarchar(100) NULL,
+    ID_Oddeleni int NULL,
+    ID_Level int NULL
+)
+GO
+
+CREATE TABLE ORGANIZACNISTRUKTURA_Oddeleni (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Nazev nvarchar(100) NULL
 )
 GO
 
@@ -270,5 +280,18 @@ CREATE TABLE PERSONALISTIKA_SrazkyZeMzdy (
     DatumZavedeni datetime NULL,
     Zapsal int NULL,
     Zrusil int NULL
+)
+GO
+
+-- A user's pictures (fncs.UZIVATELE_SaveObrazek: a row from Database.NewID, then its name,
+-- description, stored file name, extension and bytes).
+CREATE TABLE UZIVATELE_Obrazky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Uzivatel int NULL,
+    Obrazek_Nazev nvarchar(255) NULL,
+    Obrazek_Popis nvarchar(500) NULL,
+    Obrazek_Soubor nvarchar(50) NULL,
+    Obrazek_Pripona nvarchar(10) NULL,
+    Obrazek varbinary(max) NULL
 )
 GO

@@ -39,3 +39,13 @@ ALTER TABLE SKLAD_Produkty ADD
     Barva int NULL,
     Have_Image int NULL
 GO
+
+-- The contact centre's search history, newest first per user (frmContactCenter
+-- SaveSearchHistoryItem, frmSearchHistory); the insert gives no date.
+CREATE TABLE GLOBAL_ManagerSearchHistory (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Text nvarchar(255) NULL,
+    ID_Uzivatel int NULL,
+    Datum datetime NULL DEFAULT getdate()
+)
+GO

@@ -21,3 +21,42 @@ GO
 -- A centre's colour scheme for the main window's header (Core.NETCore.Strediska.UI.BranchScheme).
 ALTER TABLE PROVOZOVNY_CIS_Strediska ADD ColorScheme int NULL
 GO
+
+-- The telephone panes' code lists, a line's state (dpPhoneLines: Current_StateID; 0 idle,
+-- 1 ringing, 2 dialling, 3 in a call) and a call's direction (dpPhoneCalls: ID_Smer; 1 incoming,
+-- 2 outgoing), with what the panes read of a line (its current call, which lines the pane
+-- watches, in what order, calls waiting in the group) and of a call (CallTime: TimeSpan ticks).
+CREATE TABLE NETCOM_PhoneLines_CIS_State (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Text nvarchar(50) NULL
+)
+GO
+
+CREATE TABLE NETCOM_PhoneLines_CIS_SmerHovoru (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Text nvarchar(50) NULL
+)
+GO
+
+ALTER TABLE NETCOM_PhoneLines ADD
+    Current_StateID int NULL,
+    Current_IDKontakt int NULL,
+    Current_IDProvozovna int NULL,
+    Current_IDOsoba int NULL,
+    Current_UserID int NULL,
+    Current_CallerID nvarchar(50) NULL,
+    Typ int NULL,
+    RingStart datetime NULL,
+    DialStart datetime NULL,
+    CallStart datetime NULL,
+    CallID int NULL,
+    IsLoggedInGroup int NULL,
+    DND int NULL,
+    Is_Controled int NULL,
+    Is_Active int NULL,
+    SortIndex int NULL,
+    WaitingCalls int NULL
+GO
+
+ALTER TABLE NETCOM_PhoneLines_Log ADD CallTime bigint NULL
+GO
