@@ -49,7 +49,6 @@ CREATE TABLE a_Ciselnik (
     Val_6 nvarchar(255) NULL,
     Val_7 nvarchar(255) NULL,
     Val_8 nvarchar(255) NULL,
-    Val_20 nvarchar(255) NULL,
     Locked int NULL,
     SortIndex int NULL
 )
