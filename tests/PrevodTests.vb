@@ -334,7 +334,7 @@ Public Class PrevodTests
     ''' <summary>
     ''' PREHLED_VYROBY's Nový: 3 of a product made of 2 of A and 1 of B, produced at once (Vyrobit).
     ''' A goes from 10 to 4, B from 8 to 5, the product's card holds 3; opened from the list, the
-    ''' order is produced and keeps the note typed in it.
+    ''' order is produced, shows its unit (ks) and keeps the note typed in it.
     ''' </summary>
     <Fact>
     Public Sub PREHLED_VYROBY_ProducesAProductFromTwoComponents()
@@ -355,13 +355,15 @@ Public Class PrevodTests
             Dim Row = RowOf(Grd, "KodVyrobku", "V032")
             Grd.Selected.Rows.Clear()
             Row.Selected = True
-            Dim Stav As String = Nothing
+            Dim Stav As String = Nothing, Jednotka As String = Nothing
             Driving(Sub() Click(L, "Otevřít"), Sub(f)
                                                    Stav = Find(Of Control)(f, "lblStavPrevodu").Text
+                                                   Jednotka = Find(Of Control)(f, "lblMJ").Text
                                                    Find(Of Control)(f, "TxtPoznamka").Text = "Hotovo 032"
                                                    Find(Of Button)(f, "BtnOK").PerformClick()
                                                End Sub)
             Assert.Equal("Vyrobeno", Stav)
+            Assert.Equal("ks", Jednotka)
             Assert.Equal("Hotovo 032", Value("SELECT Poznamka FROM DOKLADY_Vyroba WHERE ID_Sklad=@p0", SkladZdroj))
         End Using
     End Sub

@@ -1,6 +1,6 @@
 Namespace NETCore.Enums
-''' <summary>Ciselniky podle jmena (a_Ciselnik_Seznam_Ciselniku.ID), jak je cisluje Ciselniky.E_Ciselnik.CiselnikType.</summary>
+''' <summary>Sloupec polozky ciselniku pro Ciselnik.GetItem podle ciselniku: merna jednotka se ukazuje zkratkou (032 FDVyroba).</summary>
 Public Enum CiselnikType
-    MJednotka = 20
+    MJednotka = Ciselniky.Enums.Sloupce.ZKRATKA
 End Enum
 End Namespace
