@@ -338,11 +338,12 @@ Public Class Rewriter
         Dim fromAt = FindTop(setAt + 1, Tl.Count, "FROM")
         Dim whereAt = FindTop(setAt + 1, Tl.Count, "WHERE")
         Dim setEnd = If(fromAt > 0, fromAt, If(whereAt > 0, whereAt, Tl.Count))
-        Dim cols As New List(Of String), exprs As New List(Of String)
+        Dim cols As New List(Of String), exprs As New List(Of String), lone As New List(Of Boolean)
         For Each p In Split(setAt + 1, setEnd)
             Dim eq = p(0)
             While eq < p(1) AndAlso Tok(eq).Text <> "=" AndAlso Tok(eq).Text <> "+=" AndAlso Tok(eq).Text <> "-=" : eq += 1 : End While
             cols.Add(Range(eq - 1, eq))
+            lone.Add(p(1) = eq + 2 AndAlso Tok(eq).Text = "=" AndAlso (Tok(eq + 1).Kind = TokKind.Str OrElse Tok(eq + 1).Is_("NULL")))
             ' SET a += x is SET a = a + x
             exprs.Add(If(Tok(eq).Text.Length = 2, cols.Last() & " " & Tok(eq).Text.Substring(0, 1) & " ", "") & Range(eq + 1, p(1)))
         Next
@@ -351,9 +352,10 @@ Public Class Rewriter
         End If
         ' UPDATE x SET ... FROM t x JOIN ... WHERE ...: the new values are worked out by the join, row by ctid.
         Dim target = Tok(setAt - 1)
-        Dim sel = String.Join(", ", exprs.Select(Function(e, n) "(" & e & ") as ixl_c" & n))
-        Return "update " & TargetTable(target, fromAt + 1, Tl.Count) & " as ixl_u set " & String.Join(", ", cols.Select(Function(c, n) c & " = ixl_q.ixl_c" & n)) &
-               " from (select " & Ident(target.Value, True) & ".ctid as ixl_ctid, " & sel & " " & Range(fromAt, Tl.Count) & ") ixl_q where ixl_u.ctid = ixl_q.ixl_ctid"
+        ' A lone string or NULL stays in the outer SET: the inner select would type it as text.
+        Dim sel = String.Concat(exprs.Select(Function(e, n) If(lone(n), "", ", (" & e & ") as ixl_c" & n)))
+        Return "update " & TargetTable(target, fromAt + 1, Tl.Count) & " as ixl_u set " & String.Join(", ", cols.Select(Function(c, n) c & " = " & If(lone(n), exprs(n), "ixl_q.ixl_c" & n))) &
+               " from (select " & Ident(target.Value, True) & ".ctid as ixl_ctid" & sel & " " & Range(fromAt, Tl.Count) & ") ixl_q where ixl_u.ctid = ixl_q.ixl_ctid"
     End Function
 #End Region
 
