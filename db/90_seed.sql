@@ -83,3 +83,8 @@ INSERT INTO a_Ciselnik (ID, CiselnikID, Val_1, Locked, SortIndex) VALUES (9, 10,
 INSERT INTO a_Ciselnik (ID, CiselnikID, Val_1, Locked, SortIndex) VALUES (10, 10, N'Česká pošta', 0, 1)
 SET IDENTITY_INSERT a_Ciselnik OFF
 GO
+
+-- One transport service (Core Doprava.ListOfDopravniSluzby): the document editors (053 customer
+-- order, 052 delivery note) and 044's carrier editor offer no empty item and read the one selected.
+INSERT INTO DOPRAVA_CIS_SkupinyDoprav (NazevDopravy, Zakazat) VALUES (N'Osobní odběr', 0)
+GO

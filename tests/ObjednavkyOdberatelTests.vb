@@ -233,3 +233,88 @@ Public Class ObjednavkyOdberatelTests
         Assert.Equal(Kurz, CDbl(Value("SELECT Kurz FROM OBJEDNAVKY WHERE ID=@ID", ID)))
     End Sub
 End Class
+
+''' <summary>
+''' OBJED_ODBER's Add on the database as db/ loads it: this class inserts no transport (the class
+''' above does), so the order editor offers the transports that the seed ships.
+''' </summary>
+<Collection("Start")>
+Public Class ObjednavkaOdberateleNovaTests
+    Implements IDisposable
+
+    Private ReadOnly IDOdberatel As Integer
+
+    Public Sub New(Fixture As StartFixture)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
+        Core.CoreProperties.CoreInfo.State = Core.Enums.SystemState.AP_WORKING
+        ' As MapClasses does.
+        Core.NETCore.Partneri.Partner.SetNew(Ixleza.Partneri.PCLInterface_Partneri.GetNew)
+        Core.NETCore.Objednavky.Odberatele.Objednavka.SetNew(PCLObjednavkyOdberatele.GetInterface)
+        IDOdberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeOdberatel) VALUES (N'Test 053 Ložiska', 1); SELECT SCOPE_IDENTITY()"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Core.[Shared].ErrorHandler.IsUiEnabled = False
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Assembly Is GetType(PCLUI).Assembly).ToList
+            f.Dispose()
+        Next
+        Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka IN (SELECT ID FROM OBJEDNAVKY WHERE ID_Kontakt=@ID); DELETE FROM OBJEDNAVKY WHERE ID_Kontakt=@ID; DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", IDOdberatel)
+    End Sub
+
+    <Fact>
+    Public Sub OBJED_ODBER_AddForAPickedCustomerOpensTheOrder()
+        MainWindow.RunModule("OBJED_ODBER")
+        Dim Seznam = Find(Of ctlObjednavky)(Application.OpenForms.OfType(Of frmList_ObjednavkyPrijate).Last, "CtlObjednavkyOdberatele21")
+        Dim Posledni = CInt(Value("SELECT isnull(max(ID),0) FROM OBJEDNAVKY"))
+        Dim Zakaznik As Object = Nothing
+        Dim Boxy As New List(Of String)
+        Dim Chyba As Exception = Nothing
+        ' The editor notes the customer of the order that Add made, and is cancelled.
+        Dim Editor = Sub(E As Objednavka_Odberatel)
+                         Zakaznik = Value("SELECT ID_Kontakt FROM OBJEDNAVKY WHERE ID_Typ=1 AND ID>@ID", Posledni)
+                         Find(Of Button)(E, "BtnStorno").PerformClick()
+                     End Sub
+        ' Errors handed to the error handler show in its box, and are noted.
+        Core.[Shared].ErrorHandler.IsUiEnabled = True
+        Dim Videno As New List(Of Form)
+        Dim Konec = Now.AddMinutes(2)
+        Using Tick As New Timer With {.Interval = 100}
+            AddHandler Tick.Tick, Sub()
+                                      If Dialogove.Prosle(Konec) Then Return
+                                      Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not Videno.Contains(x))
+                                      If f Is Nothing OrElse Not Dialogove.Pripraven(f) Then Return
+                                      Videno.Add(f)
+                                      f.BeginInvoke(New MethodInvoker(Sub()
+                                                                          Try
+                                                                              If TypeOf f Is Ixleza.Partneri.UI_Seznam Then
+                                                                                  Dim Grd = Find(Of Core.IxleZaGrid)(f, "Grd")
+                                                                                  Grd.Selected.Rows.Clear()
+                                                                                  Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = IDOdberatel).Selected = True
+                                                                                  Find(Of Button)(f, "BtnOK").PerformClick()
+                                                                              ElseIf TypeOf f Is Objednavka_Odberatel Then
+                                                                                  Editor(DirectCast(f, Objednavka_Odberatel))
+                                                                              Else
+                                                                                  Boxy.Add(String.Join(" ", f.GetType.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))))
+                                                                                  f.Close()
+                                                                              End If
+                                                                          Catch ex As Exception
+                                                                              Chyba = ex
+                                                                              f.Close()
+                                                                          End Try
+                                                                      End Sub))
+                                  End Sub
+            Tick.Start()
+            Dialogove.Nastroj(Seznam, "Add")
+            ' Opened beside an active window, the editor is not modal.
+            Dim Otevreny = Application.OpenForms.OfType(Of Objednavka_Odberatel).FirstOrDefault(Function(x) x.Visible AndAlso Not Videno.Contains(x))
+            If Otevreny IsNot Nothing Then Editor(Otevreny)
+            Application.DoEvents()
+            Tick.Stop()
+        End Using
+        If Chyba IsNot Nothing Then Throw New Exception("A window failed", Chyba)
+        Assert.Empty(Boxy)
+        Assert.Equal(IDOdberatel, CInt(Zakaznik))
+    End Sub
+End Class
