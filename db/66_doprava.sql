@@ -164,3 +164,78 @@ GO
 -- automatic items (Synaptic_Vydej_Sluzba) and the service's prices (022 Synaptic_Sluzby_Ceny).
 ALTER TABLE SKLAD_Produkty ADD Cena_IndividualniNastaveni int NULL
 GO
+
+-- The carriers' routing tables (ctlNakladoveListy.GetRouten_*): per transport the route and depot
+-- of a postcode range of a country, the country numbers by two-letter code and the table version.
+CREATE TABLE DOPRAVA_Routen_Trasy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Doprava int NULL,
+    Kod_Zeme nvarchar(10) NULL,
+    PSC_OD nvarchar(10) NULL,
+    PSC_DO nvarchar(10) NULL,
+    Trasa nvarchar(10) NULL,
+    Depo nvarchar(10) NULL
+)
+GO
+CREATE TABLE DOPRAVA_Routen_Zeme (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Doprava int NULL,
+    Zeme_Kod2 nvarchar(2) NULL,
+    Zeme_Cislo nvarchar(10) NULL
+)
+GO
+CREATE TABLE DOPRAVA_Routen_Verze (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Doprava int NULL,
+    Verze nvarchar(50) NULL
+)
+GO
+
+-- The loading list's columns that a transport asks the user for (ctlNakladoveListy.zl_Get_Udaj_Dynamicky):
+-- the columns with their source type, and the columns of each transport.
+CREATE TABLE DOPRAVA_Sloupce_Typy (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    NazevTypuSloupce nvarchar(100) NULL
+)
+GO
+CREATE TABLE DOPRAVA_Sloupce (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Pole_Polozky nvarchar(50) NULL,
+    Nazev_Polozky nvarchar(100) NULL,
+    Zdroj_Informace int NULL
+)
+GO
+CREATE TABLE DOPRAVA_CIS_SeznamDoprav_Polozky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    DopravaID int NULL,
+    SloupecID int NULL
+)
+GO
+
+-- A customer's delivery times by transport group (038 Transport.DeliveryTimes.GetDeliveryTimes2Customer):
+-- the groups hidden on the e-shop that a partner (a branch, or with IDProvozovna -1 its head office)
+-- may still use, and each group's order and delivery times by weekday.
+CREATE TABLE DOPRAVA_CIS_SkupinyDoprav_Vyjimky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDSkupinaDoprav int NULL,
+    IDCentrala int NULL,
+    IDProvozovna int NULL
+)
+GO
+CREATE TABLE DELIVERY_Times_ToCustomer (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDDoprava int NULL,
+    VariantName nvarchar(100) NULL,
+    TimeOnHour int NULL,
+    TimeOnMinute int NULL,
+    DeliveryHour int NULL,
+    DeliveryMinute int NULL,
+    Valid_PO int NULL,
+    Valid_UT int NULL,
+    Valid_ST int NULL,
+    Valid_CT int NULL,
+    Valid_PA int NULL,
+    Valid_SO int NULL,
+    Valid_NE int NULL
+)
+GO

@@ -149,3 +149,23 @@ CREATE VIEW std_Kontakty AS
 SELECT SYSTEM_Kontakty.ID, SYSTEM_Kontakty.NazevFirmy AS Nazev_Firmy, SYSTEM_Kontakty.ID_Stat, SYSTEM_Kontakty.JeDodavatel_Zkratka
 FROM SYSTEM_Kontakty
 GO
+
+-- The deliveries of a supplier order item: the received document and the quantity it brought
+-- (the item editor's tab, ctlBuyInfo).
+CREATE TABLE OBJEDNAVKY_Polozky_Dodavky (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDObjednavkaPolozka int NULL,
+    IDDoklad int NULL,
+    Qty float NULL
+)
+GO
+
+-- A warehouse's alternative warehouses by priority, that an order may be served from
+-- (038 Objednavky.Dodavatele.Objednavka.GetPotentialOrderItems).
+CREATE TABLE PROVOZOVNY_CIS_Sklady_Alternativa (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    ID_Sklad int NULL,
+    ID_Sklad_Alt int NULL,
+    Priorita int NULL
+)
+GO

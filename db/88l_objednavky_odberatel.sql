@@ -146,3 +146,15 @@ ALTER TABLE OBJEDNAVKY_Polozky ADD
     SortOrder int NULL,
     ForceRelease int NULL
 GO
+
+-- Customer orders waiting for their immediate release (038 Objednavka.AddToFastRelease, 053's
+-- release with Vynutit); Commited 1 once released.
+CREATE TABLE OBJEDNAVKY_FastRelease (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDSklad int NULL,
+    IDStredisko int NULL,
+    IDObjednavka int NULL,
+    DateCreated datetime NULL,
+    Commited int NULL
+)
+GO

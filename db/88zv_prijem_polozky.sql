@@ -8,3 +8,18 @@ ALTER TABLE DOKLADY_Polozky ADD
     ID_Mena int NULL,
     ID_Skupina int NULL
 GO
+
+-- Serial numbers of goods: received by an item of a received document (009 Add_SerNum,
+-- Add_SerNum_BarCode, frmSerialNumsGenerator, ctlSerialnum) and issued by an item of an issued
+-- one (052 AX_SerialNum_Item, Core Warehouse.SerialNumbers). New rows come from Database.NewID.
+CREATE TABLE DOKLADY_Polozky_SerNum (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    Cislo nvarchar(100) NULL,
+    ID_Doklad_In int NULL,
+    ID_Polozka_In int NULL,
+    ID_Polozka_Out int NULL,
+    ID_Produkt int NULL,
+    ID_Skupina int NULL,
+    ID_SkladKarta int NULL
+)
+GO
