@@ -132,6 +132,47 @@ Public Class ObjednavkyTests
     End Sub
 
     <Fact>
+    Public Sub OBJED_DODAV_GoodsItemOfTheSupplierInTheNewOrder()
+        Using L = OpenOrders()
+            Dim W = StartWizard(L)
+            ' The supplier is searched by name in ctlPartner's search field (Enter).
+            Dim Hledat = Find(Of Control)(Find(Of Ixleza.Partneri.ctlPartner)(W, "AX_Zakaznik1"), "TxtHledatFirmu")
+            Hledat.Text = "Test 053 Dodavatel"
+            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Hledat, {New KeyEventArgs(Keys.Enter)})
+            Application.DoEvents()
+            Find(Of Button)(W, "BtnNext").PerformClick()
+            Application.DoEvents()
+            Find(Of Button)(W, "BtnNext").PerformClick()
+            Application.DoEvents()
+            Dim ID = Orders().Single
+            Dim Editor = Application.OpenForms.OfType(Of ObjednavkaDodavatel).Last(Function(f) f.Visible)
+
+            ' The item dialog opens with no error box; the product of the test group is saved.
+            Dim Boxes As New List(Of String)
+            Core.[Shared].ErrorHandler.IsUiEnabled = True
+            Try
+                Dialogs(Sub() ClickTool(Toolbar(Find(Of Synaptic_Objednavky_Vydane_Polozky)(Editor, "Synaptic_Objednavky_Vydane_Polozky1"), "UltraToolbarsManager1"), "Add_Zbozi"),
+                        Sub(f)
+                            If TypeOf f IsNot Polozka_Zbozi Then
+                                Boxes.Add(String.Join(" ", f.GetType.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))))
+                                f.Close()
+                                Return
+                            End If
+                            Find(Of Core.ctlProductGroup)(f, "CtlProductGroup1").IDSkupina = IDSkupina
+                            Find(Of Ixleza.Controls.INumericEditor)(f, "nmeMnozstvi").Value = 4
+                            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(f, "cboMJednotky").SelectedIndex = 0
+                            Find(Of Button)(f, "BtnOK").PerformClick()
+                        End Sub)
+            Finally
+                Core.[Shared].ErrorHandler.IsUiEnabled = False
+            End Try
+            Assert.Empty(Boxes)
+            Assert.Equal(IDProdukt, CInt(Value("SELECT ID_Produkt FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
+            Assert.Equal(4.0, CDbl(Value("SELECT Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OBJED_DODAV_SetAsSentMarksTheOrder()
         Dim ID = Core.NETCore.Objednavky.Dodavatele.Objednavka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDDodavatel, 1, 1.0)
         Using L = OpenOrders()
