@@ -91,3 +91,14 @@ CREATE TABLE EDI_SETTINGS_MKSOFT (
     IDStredisko int NULL
 )
 GO
+-- The MKSoft export's accounts of a received document per supplier (setMKSOFT_PDL, EditPredkontace).
+CREATE TABLE EDI_SETTINGS_MKSOFT_Predkontace (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    IDKontakt int NULL,
+    ZakladDane_MD nvarchar(50) NULL,
+    ZakladDane_DL nvarchar(50) NULL,
+    DPH_MD nvarchar(50) NULL,
+    DPH_DL nvarchar(50) NULL,
+    DPH_Typ nvarchar(50) NULL
+)
+GO
