@@ -310,7 +310,7 @@ Public Class Rewriter
             Dim k = j + 1
             If Tok(k).Is_("AS") Then k += 1
             If k < b AndAlso (Tl(j).Kind = TokKind.Word OrElse Tl(j).Kind = TokKind.Quoted) AndAlso (Tok(k).Kind = TokKind.Word OrElse Tok(k).Kind = TokKind.Quoted) _
-               AndAlso String.Equals(Tok(k).Value, target.Value, StringComparison.OrdinalIgnoreCase) AndAlso Not Tl(j).Is_("ON", "JOIN", "FROM", "AND", "OR", "=") Then
+               AndAlso String.Equals(Tok(k).Value, target.Value, StringComparison.OrdinalIgnoreCase) AndAlso Tok(k + 1).Text <> "." AndAlso Not Tl(j).Is_("ON", "JOIN", "FROM", "AND", "OR", "=") Then
                 Return Range(j, j + 1)
             End If
         Next
