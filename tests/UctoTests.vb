@@ -222,6 +222,24 @@ Public Class UctoTests
             Value("DELETE FROM UCTO_Denik WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub UCTO_NASTROJE_TheRateRefreshGivesAMonthsForeignVatEntriesTheRateOfTheirDay()
+        Value("INSERT INTO GLOBAL_KurzyMen (ID_Mena, Datum, Kurz, Kurz_Mnozstvi) VALUES (2, '20260301', 25.1, 1), (2, '20260310', 25.3, 1), (2, '20260320', 25.5, 1)")
+        Dim Zapis = CInt(Value("INSERT INTO UCTO_DPH (ID_Doklad, Datum, ID_Mena, Kurz) VALUES (-901, '20260312', 2, 1); SELECT SCOPE_IDENTITY()"))
+        Try
+            Using F = Open(New frmNastroje)
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboRok").Value = 2026
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboMesic").Value = 3
+                Find(Of Ixleza.Controls.IStandardCheckBox)(F, "chkOpraitKurzyDPH").Checked = True
+                Find(Of Ixleza.Controls.IStandardButton)(F, "BtnStart").PerformClick()
+                Application.DoEvents()
+            End Using
+            Assert.Equal(25.3, CDbl(Value("SELECT Kurz FROM UCTO_DPH WHERE ID=@ID", Zapis)))
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID=@ID; DELETE FROM GLOBAL_KurzyMen WHERE Datum IN ('20260301', '20260310', '20260320')", Zapis)
+        End Try
+    End Sub
     ''' <summary>A receipt (ID_Typ 1) or an issue (2) of today with one line of 4 pieces at 25.</summary>
     Private Shared Function Pohyb(Typ As Integer, Cislo As String) As Integer
         Dim ID = CInt(Value("INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, Cislo, Dodavatel_Text) VALUES (" & Typ & ", getdate(), '" & Cislo & "', N'Velkoobchod'); SELECT SCOPE_IDENTITY()"))

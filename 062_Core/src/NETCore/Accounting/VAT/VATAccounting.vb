@@ -16,9 +16,9 @@ Public Class VATAccounting
         PreuctovatDoklad(ID)
     End Sub
 
-    ''' <summary>Zapisy DPH za mesic dostanou kurz sve meny platny k datu zapisu (KURZY_Listek).</summary>
+    ''' <summary>Zapisy DPH za mesic dostanou kurz sve meny platny k datu zapisu (GLOBAL_KurzyMen).</summary>
     Public Shared Sub AktualizovatDenniKurzProDPH(ByVal Rok As Integer, ByVal Mesic As Integer)
-        Prikaz("UPDATE UCTO_DPH SET Kurz=isnull((SELECT TOP 1 K.Kurz FROM KURZY_Listek K WHERE K.ID_Mena=UCTO_DPH.ID_Mena AND K.Datum<=UCTO_DPH.Datum ORDER BY K.Datum DESC), Kurz) " &
+        Prikaz("UPDATE UCTO_DPH SET Kurz=isnull((SELECT TOP 1 K.Kurz FROM GLOBAL_KurzyMen K WHERE K.ID_Mena=UCTO_DPH.ID_Mena AND K.Datum<=UCTO_DPH.Datum ORDER BY K.Datum DESC), Kurz) " &
                "WHERE year(Datum)=@P0 AND month(Datum)=@P1 AND isnull(Uzamceno,0)=0", Rok, Mesic)
     End Sub
 
