@@ -129,12 +129,26 @@ ALTER TABLE DOKLADY ADD
     ID_Pohledavka_PoslAkce int NULL
 GO
 
--- Documents with what is left to pay (the generator picks overdue invoices by it).
+-- Documents with what is paid and what is left to pay (the generator picks overdue invoices by
+-- it; 042's package documents and 045's payables list show the partner, the document's type,
+-- kind, currency (Mena_Cizi, the symbol), form of payment and the partner's usual transport).
 CREATE VIEW std_Doklady AS
-SELECT DOKLADY.ID, DOKLADY.ID_Kontakt, DOKLADY.ID_TypDokladu, DOKLADY.ID_Pohledavka, DOKLADY.Je_Uhrazeno, DOKLADY.Je_Storno,
-       DOKLADY.Datum_Splatnost, isnull(DOKLADY.Castka,0) AS Castka_Fakturovano,
-       isnull(DOKLADY.Castka,0) - isnull((SELECT sum(DOKLADY_Uhrady.Castka) FROM DOKLADY_Uhrady WHERE DOKLADY_Uhrady.ID_Doklad = DOKLADY.ID),0) AS Zbyva_Uhradit
+SELECT DOKLADY.ID, DOKLADY.ID_Kontakt, DOKLADY.ID_Sklad, DOKLADY.ID_Stredisko, DOKLADY.ID_TypDokladu, DOKLADY.ID_DruhDokladu,
+       DOKLADY.ID_Pohledavka, DOKLADY.Je_Uhrazeno, DOKLADY.Je_Storno, DOKLADY.Podepsano, DOKLADY.Datum, DOKLADY.Datum_Prijeti,
+       DOKLADY.Datum_Splatnost, DOKLADY.ID_Mena, DOKLADY.Kurz, SYSTEM_KONTAKTY.NazevFirmy AS Nazev_Firmy,
+       isnull(DOKLADY.Castka,0) AS Castka_Fakturovano, isnull(Uhrady.Castka,0) AS Castka_Uhrazena,
+       isnull(DOKLADY.Castka,0) - isnull(Uhrady.Castka,0) AS Zbyva_Uhradit, MenaCizi.Val_4 AS Mena_Cizi,
+       DOKLADY_CIS_FormyUhrady.FormaUhrady, DOKLADY_CIS_Typy.Nazev AS Typ_Dokladu, DOKLADY_CIS_Druhy.Nazev AS DruhDokladu,
+       DOKLADY.VariabilniSymbol, DOKLADY.KonstantniSymbol, DOKLADY.SpecifickySymbol,
+       DOPRAVA_CIS_SkupinyDoprav.NazevDopravy AS DopravaOB, DOKLADY.Poznamka
 FROM DOKLADY
+LEFT JOIN (SELECT ID_Doklad, sum(Castka) AS Castka FROM DOKLADY_Uhrady GROUP BY ID_Doklad) Uhrady ON Uhrady.ID_Doklad = DOKLADY.ID
+LEFT JOIN SYSTEM_KONTAKTY ON SYSTEM_KONTAKTY.ID = DOKLADY.ID_Kontakt
+LEFT JOIN a_Ciselnik MenaCizi ON MenaCizi.ID = DOKLADY.ID_Mena_Cizi
+LEFT JOIN DOKLADY_CIS_FormyUhrady ON DOKLADY_CIS_FormyUhrady.ID = DOKLADY.ID_FormaUhrady
+LEFT JOIN DOKLADY_CIS_Typy ON DOKLADY_CIS_Typy.ID = DOKLADY.ID_TypDokladu
+LEFT JOIN DOKLADY_CIS_Druhy ON DOKLADY_CIS_Druhy.ID = DOKLADY.ID_DruhDokladu
+LEFT JOIN DOPRAVA_CIS_SkupinyDoprav ON DOPRAVA_CIS_SkupinyDoprav.ID = SYSTEM_KONTAKTY.Doprava_Ostatni_Val
 GO
 
 -- The partner-name view gains the partner's default form of payment (the packages' list).
