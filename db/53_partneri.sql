@@ -564,10 +564,15 @@ CREATE TABLE SYSTEM_Kontakty_Slevy (
 )
 GO
 
+-- Yes/no by a flag's value (041's customer turnover shows Archivace, JeOdberatel and
+-- JeDodavatel_Zbozi by it).
 CREATE TABLE a_Ciselnik_AnoNe (
     ID int PRIMARY KEY,
-    Val_1 nvarchar(10) NULL
+    Val_N nvarchar(10) NULL
 )
+GO
+
+INSERT INTO a_Ciselnik_AnoNe (ID, Val_N) VALUES (0, N'NE'), (1, N'ANO')
 GO
 
 -- A partner's CRM folders (Synaptic_Kontakty_Slozky).

@@ -111,12 +111,15 @@ ALTER TABLE SKLAD_Kosik ADD
 GO
 
 -- Suppliers of goods by name (the proposal's supplier list) with their abbreviation (008's
--- sub-cards of a product, Synaptic_Sklad_Podkarty).
+-- sub-cards of a product, Synaptic_Sklad_Podkarty), archive flag, address and registration
+-- number (041's customer turnover, odberatele_Obraty(_Vyvoj)).
 DROP VIEW std_NazevFirmy
 GO
 
 CREATE VIEW std_NazevFirmy AS
-SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev_Firmy, SYSTEM_KONTAKTY.JeDodavatel_Zbozi, SYSTEM_KONTAKTY.JeDodavatel_Zkratka
+SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev_Firmy, SYSTEM_KONTAKTY.JeDodavatel_Zbozi, SYSTEM_KONTAKTY.JeDodavatel_Zkratka,
+       SYSTEM_KONTAKTY.Archivace, SYSTEM_KONTAKTY.Ulice AS Adresa_Ulice, SYSTEM_KONTAKTY.PSC AS Adresa_PSC, SYSTEM_KONTAKTY.Mesto AS Adresa_Mesto,
+       SYSTEM_KONTAKTY.Okres AS Adresa_Okres, SYSTEM_KONTAKTY.Kraj AS Adresa_Kraj, SYSTEM_KONTAKTY.ICO AS ICO_text
 FROM SYSTEM_KONTAKTY
 GO
 
