@@ -64,7 +64,8 @@ GO
 
 -- The telephone exchange's lines and its call log, as the call reports (telefony_*) and the
 -- employees' turnover (obrat_Zamestanci: answered incoming calls, ID_Smer 1 and id_Vyhodnoceni 1)
--- read them.
+-- read them; the call overview (telefony_PrehledHovoru) shows how long an incoming call rang or an
+-- outgoing one was dialled (RingTimeSeconds, DialTimeSeconds) before it was answered.
 CREATE TABLE NETCOM_PhoneLines (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Line_Name nvarchar(100) NULL
@@ -83,6 +84,8 @@ CREATE TABLE NETCOM_PhoneLines_Log (
     DialStart datetime NULL,
     CallStart datetime NULL,
     CallTimeSeconds int NULL,
+    RingTimeSeconds int NULL,
+    DialTimeSeconds int NULL,
     Poznamka nvarchar(500) NULL
 )
 GO
