@@ -62,6 +62,11 @@ GO
 ALTER TABLE DOKLADY_Polozky ADD ID_DruhPohybu int NULL
 GO
 
+-- The customer order's item that an issued item comes from (038 Vydejka writes it) and whether it
+-- was sold at an action price, as the sales and issues reports show them.
+ALTER TABLE DOKLADY_Polozky ADD ID_Objednavka_Polozka int NULL, ActionPrice int NULL
+GO
+
 -- The telephone exchange's lines and its call log, as the call reports (telefony_*) and the
 -- employees' turnover (obrat_Zamestanci: answered incoming calls, ID_Smer 1 and id_Vyhodnoceni 1)
 -- read them; the call overview (telefony_PrehledHovoru) shows how long an incoming call rang or an

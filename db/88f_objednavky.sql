@@ -145,11 +145,13 @@ GO
 ALTER TABLE SYSTEM_Kontakty_Cenik ADD ID_Mena int NULL, Mena nvarchar(10) NULL
 GO
 
--- Partners by name with the supplier's short name (the supplier order list).
+-- Partners by name with the supplier's short name (the supplier order list) and the name of
+-- the country (041's sales and issues reports, Adresa_Stat).
 DROP VIEW std_Kontakty
 GO
 
 CREATE VIEW std_Kontakty AS
-SELECT SYSTEM_Kontakty.ID, SYSTEM_Kontakty.NazevFirmy AS Nazev_Firmy, SYSTEM_Kontakty.ID_Stat, SYSTEM_Kontakty.JeDodavatel_Zkratka
-FROM SYSTEM_Kontakty
+SELECT SYSTEM_Kontakty.ID, SYSTEM_Kontakty.NazevFirmy AS Nazev_Firmy, SYSTEM_Kontakty.ID_Stat, SYSTEM_Kontakty.JeDodavatel_Zkratka,
+       S.Val_1 AS Adresa_Stat
+FROM SYSTEM_Kontakty LEFT JOIN a_Ciselnik S ON S.ID = SYSTEM_Kontakty.Stat
 GO

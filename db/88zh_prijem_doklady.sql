@@ -50,7 +50,8 @@ CREATE TABLE GLOBAL_KurzyMen_Platne (
 )
 GO
 
--- The partner-name view gains the partner's country (the received documents' list by region).
+-- The partner-name view gains the partner's country (the received documents' list by region)
+-- and the country's abbreviation (023's export of received documents, ADR_Stat_Zkratka).
 DROP VIEW V_KONTAKTY_NAZEV
 GO
 
@@ -58,6 +59,6 @@ CREATE VIEW V_KONTAKTY_NAZEV AS
 SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev, SYSTEM_KONTAKTY.JeDodavatel_Zkratka AS Dodavatel_Zkratka, SYSTEM_KONTAKTY.ICO, SYSTEM_KONTAKTY.DIC,
        SYSTEM_KONTAKTY.Ulice AS ADR_Ulice, SYSTEM_KONTAKTY.PSC AS ADR_PSC, SYSTEM_KONTAKTY.Mesto AS ADR_Mesto,
        SYSTEM_KONTAKTY.Okres AS ADR_Okres, SYSTEM_KONTAKTY.Kraj AS ADR_Kraj, SYSTEM_KONTAKTY.Stat AS ADR_Stat,
-       SYSTEM_KONTAKTY.VychoziFormaUhrady, SYSTEM_KONTAKTY.ID_Stat
-FROM SYSTEM_KONTAKTY
+       SYSTEM_KONTAKTY.VychoziFormaUhrady, SYSTEM_KONTAKTY.ID_Stat, S.Val_2 AS ADR_Stat_Zkratka
+FROM SYSTEM_KONTAKTY LEFT JOIN a_Ciselnik S ON S.ID = SYSTEM_KONTAKTY.Stat
 GO
