@@ -62,9 +62,15 @@ GO
 ALTER TABLE DOKLADY_Polozky ADD ID_DruhPohybu int NULL
 GO
 
+-- The customer order's item that an issued item comes from (038 Vydejka writes it) and whether it
+-- was sold at an action price, as the sales and issues reports show them.
+ALTER TABLE DOKLADY_Polozky ADD ID_Objednavka_Polozka int NULL, ActionPrice int NULL
+GO
+
 -- The telephone exchange's lines and its call log, as the call reports (telefony_*) and the
 -- employees' turnover (obrat_Zamestanci: answered incoming calls, ID_Smer 1 and id_Vyhodnoceni 1)
--- read them.
+-- read them; the call overview (telefony_PrehledHovoru) shows how long an incoming call rang or an
+-- outgoing one was dialled (RingTimeSeconds, DialTimeSeconds) before it was answered.
 CREATE TABLE NETCOM_PhoneLines (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Line_Name nvarchar(100) NULL
@@ -83,6 +89,8 @@ CREATE TABLE NETCOM_PhoneLines_Log (
     DialStart datetime NULL,
     CallStart datetime NULL,
     CallTimeSeconds int NULL,
+    RingTimeSeconds int NULL,
+    DialTimeSeconds int NULL,
     Poznamka nvarchar(500) NULL
 )
 GO

@@ -111,12 +111,15 @@ ALTER TABLE SKLAD_Kosik ADD
 GO
 
 -- Suppliers of goods by name (the proposal's supplier list) with their abbreviation (008's
--- sub-cards of a product, Synaptic_Sklad_Podkarty).
+-- sub-cards of a product, Synaptic_Sklad_Podkarty), archive flag, address and registration
+-- number (041's customer turnover, odberatele_Obraty(_Vyvoj)).
 DROP VIEW std_NazevFirmy
 GO
 
 CREATE VIEW std_NazevFirmy AS
-SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev_Firmy, SYSTEM_KONTAKTY.JeDodavatel_Zbozi, SYSTEM_KONTAKTY.JeDodavatel_Zkratka
+SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev_Firmy, SYSTEM_KONTAKTY.JeDodavatel_Zbozi, SYSTEM_KONTAKTY.JeDodavatel_Zkratka,
+       SYSTEM_KONTAKTY.Archivace, SYSTEM_KONTAKTY.Ulice AS Adresa_Ulice, SYSTEM_KONTAKTY.PSC AS Adresa_PSC, SYSTEM_KONTAKTY.Mesto AS Adresa_Mesto,
+       SYSTEM_KONTAKTY.Okres AS Adresa_Okres, SYSTEM_KONTAKTY.Kraj AS Adresa_Kraj, SYSTEM_KONTAKTY.ICO AS ICO_text
 FROM SYSTEM_KONTAKTY
 GO
 
@@ -142,13 +145,15 @@ GO
 ALTER TABLE SYSTEM_Kontakty_Cenik ADD ID_Mena int NULL, Mena nvarchar(10) NULL
 GO
 
--- Partners by name with the supplier's short name (the supplier order list).
+-- Partners by name with the supplier's short name (the supplier order list) and the name of
+-- the country (041's sales and issues reports, Adresa_Stat).
 DROP VIEW std_Kontakty
 GO
 
 CREATE VIEW std_Kontakty AS
-SELECT SYSTEM_Kontakty.ID, SYSTEM_Kontakty.NazevFirmy AS Nazev_Firmy, SYSTEM_Kontakty.ID_Stat, SYSTEM_Kontakty.JeDodavatel_Zkratka
-FROM SYSTEM_Kontakty
+SELECT SYSTEM_Kontakty.ID, SYSTEM_Kontakty.NazevFirmy AS Nazev_Firmy, SYSTEM_Kontakty.ID_Stat, SYSTEM_Kontakty.JeDodavatel_Zkratka,
+       S.Val_1 AS Adresa_Stat
+FROM SYSTEM_Kontakty LEFT JOIN a_Ciselnik S ON S.ID = SYSTEM_Kontakty.Stat
 GO
 
 -- The deliveries of a supplier order item: the received document and the quantity it brought
