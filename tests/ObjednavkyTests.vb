@@ -133,7 +133,9 @@ Public Class ObjednavkyTests
 
     <Fact>
     Public Sub OBJED_DODAV_GoodsItemOfTheSupplierInTheNewOrder()
-        Using L = OpenOrders()
+        MainWindow.RunModule("OBJED_DODAV")
+        Application.DoEvents()
+        Using L = Application.OpenForms.OfType(Of frmList_ObjednavkyVydane).Last
             Dim W = StartWizard(L)
             ' The supplier is searched by name in ctlPartner's search field (Enter).
             Dim Hledat = Find(Of Control)(Find(Of Ixleza.Partneri.ctlPartner)(W, "AX_Zakaznik1"), "TxtHledatFirmu")
