@@ -216,4 +216,30 @@ Public Class StatistikyPrehledTests
             Assert.Equal({"110", "111", "112"}, g.Items.Cast(Of UltraExplorerBarItem).Select(Function(i) i.Key).ToArray)
         End Using
     End Sub
+
+    <Theory>
+    <InlineData("110", CInt(Core.NETCore.Doklady.eDoklTyp.Vydaná_faktura))>
+    <InlineData("111", CInt(Core.NETCore.Enums.TypyDokladu.DodaciList))>
+    Public Sub SpecialReports_ShowTheSoldItemOfTheirDocument(Key As String, TypDokladu As Integer)
+        ' One line of an issue note (a kind counted in statistics), sold today on a document of
+        ' the type the report lists; the caption's dates start at this month.
+        Insert("Z_SYSTEM_GLOBAL_SETTING", "INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (300041001, N'1')")
+        Dim Doklad = Insert("DOKLADY", "INSERT INTO DOKLADY (ID_TypDokladu, Cislo_Dokladu, Datum, Datum_ZdanPlneni) VALUES (" & TypDokladu & ", N'T041-PL', getdate(), getdate())")
+        Dim Vydejka = Insert("DOKLADY_Prijemky", "INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, ID_DruhVydeje, Je_Interni) VALUES (2, getdate(), 1, 0)")
+        Insert("DOKLADY_Polozky", "INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Doklad, ID_Typ, ID_DruhPohybu, Mnozstvi_Vydej) VALUES (" & Vydejka & ", " & Doklad & ", 1, 2, 4)")
+        Using f = Otevrit()
+            Klik(f, Key)
+            Dim Sestava = Zalozky(f).Tabs(Key).TabPage.Controls(0)
+            ' An error that the grid hands to the error handler shows in its box.
+            Core.[Shared].ErrorHandler.IsUiEnabled = True
+            Try
+                Assert.Empty(Hlaseni(Sub() Find(Of Button)(Find(Of Core.IxlezaCaption)(Sestava, "IxlezaCaption1"), "BtnSearch").PerformClick()))
+            Finally
+                Core.[Shared].ErrorHandler.IsUiEnabled = False
+            End Try
+            Dim Grd = Find(Of UltraGrid)(Sestava, "Grd")
+            Dim Radek = Enumerable.Range(0, Grd.Rows.Count).Select(Function(i) Grd.Rows(i)).Single(Function(r) CStr(r.Cells("Cislo_Dokladu").Value & "") = "T041-PL")
+            Assert.Equal(4.0, CDbl(Radek.Cells("Mnozstvi").Value))
+        End Using
+    End Sub
 End Class

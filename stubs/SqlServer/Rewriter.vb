@@ -29,8 +29,10 @@ Public Class Rewriter
     Private Shared ReadOnly Hints As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "NOLOCK", "READUNCOMMITTED", "ROWLOCK", "UPDLOCK", "HOLDLOCK", "NOWAIT", "READPAST", "TABLOCK", "TABLOCKX",
         "PAGLOCK", "XLOCK", "INDEX", "FORCESEEK", "NOEXPAND", "SERIALIZABLE", "REPEATABLEREAD", "READCOMMITTED", "READCOMMITTEDLOCK"}
-    ' Words PostgreSQL reserves that SQL Server code may use as plain names.
+    ' Words PostgreSQL reserves, or takes as a column alias only after AS (YEAR(Datum) Year), that
+    ' SQL Server code may use as plain names: they go quoted.
     Private Shared ReadOnly PgOnlyReserved As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "year", "month", "day", "hour", "minute", "second", "filter", "without",
         "limit", "offset", "window", "returning", "analyse", "analyze", "array", "both", "leading", "trailing", "placing",
         "variadic", "lateral", "symmetric", "asymmetric", "only", "do", "verbose", "freeze", "ilike", "similar", "notnull",
         "concurrently", "overlaps", "binary", "collation", "localtime", "current_catalog", "deferrable", "initially", "tablesample"}
