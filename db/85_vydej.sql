@@ -30,3 +30,16 @@ ALTER TABLE DOKLADY ADD
     Rozvoz int NULL,
     Printed int NULL
 GO
+
+-- 052 Vydej: the number series of issued documents for every centre (Core Doklad.Create and Copy):
+-- invoices, advance invoices, receipts and credit notes, domestic and in a foreign currency
+-- (038 DocumentSeries.Enums.DocumentType VD_*).
+INSERT INTO DOKLADY_CiselneRady (DruhDokladu, Predpona, PocetMist, Posledni) VALUES (3002, N'FA', 6, 0)
+INSERT INTO DOKLADY_CiselneRady (DruhDokladu, Predpona, PocetMist, Posledni) VALUES (30021, N'FAZ', 6, 0)
+INSERT INTO DOKLADY_CiselneRady (DruhDokladu, Predpona, PocetMist, Posledni) VALUES (3003, N'ZF', 6, 0)
+INSERT INTO DOKLADY_CiselneRady (DruhDokladu, Predpona, PocetMist, Posledni) VALUES (30031, N'ZFZ', 6, 0)
+INSERT INTO DOKLADY_CiselneRady (DruhDokladu, Predpona, PocetMist, Posledni) VALUES (3004, N'PP', 6, 0)
+INSERT INTO DOKLADY_CiselneRady (DruhDokladu, Predpona, PocetMist, Posledni) VALUES (30041, N'PPZ', 6, 0)
+INSERT INTO DOKLADY_CiselneRady (DruhDokladu, Predpona, PocetMist, Posledni) VALUES (3005, N'DB', 6, 0)
+INSERT INTO DOKLADY_CiselneRady (DruhDokladu, Predpona, PocetMist, Posledni) VALUES (30051, N'DBZ', 6, 0)
+GO

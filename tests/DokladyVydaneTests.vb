@@ -6,7 +6,7 @@ Imports Infragistics.Win.UltraWinGrid
 ''' 052 Vydej, VYDANE_DOKL_SEZNAM, the issued-document list (Seznam_Doklady, ctlDoklady), on the SQL
 ''' Server stand-in: an invoice of two items found in the list, printed with the bulk print
 ''' (H_Tisk_Doklady, the print server's queue), paid and cancelled by a storno document from the
-''' list's tools, and the rules these tools keep.
+''' list's tools, and the rules these tools keep; the numbers that Add and CreateDobropis give.
 ''' </summary>
 <Collection("Start")>
 Public Class DokladyVydaneTests
@@ -235,5 +235,59 @@ Public Class DokladyVydaneTests
         Assert.Single(Editor)
         Assert.Equal(1.25, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID_OriginDocument=@ID AND ID_DruhDokladu=1", Po)))
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID_OriginDocument=@ID", Pred)))
+    End Sub
+
+    ''' <summary>The number that the series of kind Druh (db/85_vydej.sql) gives after its last one and Dalsich more.</summary>
+    Private Shared Function Dalsi(Druh As Integer, Predpona As String, Dalsich As Integer) As String
+        Return Predpona & (CInt(Value("SELECT Posledni FROM DOKLADY_CiselneRady WHERE DruhDokladu=@ID", Druh)) + Dalsich).ToString.PadLeft(6, "0"c)
+    End Function
+
+    ''' <summary>
+    ''' Add of the list as the main window opens it: the customer found by name and OK make an
+    ''' invoice each time; the two get consecutive numbers of the invoice series, which the invoice
+    ''' window's number label and the list's number column show.
+    ''' </summary>
+    <Fact>
+    Public Sub Add_NumbersNewInvoicesFromTheInvoiceSeries()
+        Dim Ocekavane = {Dalsi(3002, "FA", 1), Dalsi(3002, "FA", 2)}
+        Dim Cisla As New List(Of String)
+        MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
+        Application.DoEvents()
+        Using F = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
+            For i = 1 To 2
+                Dialogy(Sub() Nastroj(F, "Add"),
+                        Sub(Dlg)
+                            Dim Hledat = Find(Of Control)(Find(Of Ixleza.Partneri.ctlPartner)(Dlg, "AX_Zakaznik1"), "TxtHledatFirmu")
+                            Hledat.Text = "Odběratel seznam 052"
+                            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Hledat, {New KeyEventArgs(Keys.Enter)})
+                            Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                        End Sub,
+                        Sub(Editor)
+                            Cisla.Add(Find(Of Control)(Editor, "LblCislo").Text)
+                            Find(Of Button)(Editor, "BtnStorno").PerformClick()
+                        End Sub)
+            Next
+            Assert.Equal(Ocekavane, Cisla)
+            Nastroj(F, "Aktualizovat")
+            For Each c In Ocekavane
+                Assert.Equal(Partner, CInt(Value("SELECT ID_Kontakt FROM DOKLADY WHERE ID=@ID", CInt(Najit(F, c).Cells("ID").Value))))
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>CreateDobropis: the credit note made from the selected invoice gets the next number of the credit-note series, which the list shows.</summary>
+    <Fact>
+    Public Sub CreateDobropis_NumbersTheCreditNoteFromItsSeries()
+        Dim ID = Faktura("T052E-10")
+        Dim Ocekavane = Dalsi(3005, "DB", 1)
+        MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
+        Application.DoEvents()
+        Using F = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
+            Najit(F, "T052E-10")
+            Nastroj(F, "CreateDobropis")
+            Dim Dobropis = CInt(Value("SELECT max(ID) FROM DOKLADY WHERE ID_OriginDocument=@ID AND ID_DruhDokladu=8", ID))
+            Assert.Equal(Ocekavane, Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", Dobropis).ToString)
+            Assert.Equal(Dobropis, CInt(Najit(F, Ocekavane).Cells("ID").Value))
+        End Using
     End Sub
 End Class

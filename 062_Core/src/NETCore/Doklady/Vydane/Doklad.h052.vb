@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports Rady = Core.[Shared].DocumentSeries.Enums.DocumentType
 
 Namespace NETCore.Doklady.Vydane
 Partial Public Class Doklad
@@ -169,6 +170,7 @@ Partial Public Class Doklad
             Database.Close(cm)
         End Try
         If NoveID < 1 Then Return -1
+        ZapsatSloupec(NoveID, "Cislo_Dokladu", NoveCislo(Session, NoveID))
         If Polozky Then
             Dim Znamenko As String = If(Negate, "-1", "1")
             cm = New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_DruhPohybu, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_OriginItem) " &
@@ -184,6 +186,22 @@ Partial Public Class Doklad
         End If
         PrepocetDokladu(NoveID)
         Return NoveID
+    End Function
+
+    ''' <summary>
+    ''' Pouzije dalsi cislo rady druhu dokladu ID (zalohova faktura, paragon, dobropis, jinak faktura;
+    ''' doklad v cizi mene zahranicni radu) na stredisku relace Session a vrati ho.
+    ''' </summary>
+    Private Shared Function NoveCislo(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer) As String
+        Dim Cizi As Boolean = JeZahranicni(ID)
+        Dim Rada As Rady
+        Select Case UniversalController.Druh(ID)
+            Case Enums.Druhy.FakturaZalohova : Rada = If(Cizi, Rady.VD_ZalohovaFaktura_Zahranicni, Rady.VD_ZalohovaFaktura)
+            Case Enums.Druhy.Paragon : Rada = If(Cizi, Rady.VD_Paragon_Zahranicni, Rady.VD_Paragon)
+            Case Enums.Druhy.Dobropis : Rada = If(Cizi, Rady.VD_Dobropis_Zahranicni, Rady.VD_Dobropis)
+            Case Else : Rada = If(Cizi, Rady.VD_Faktura_Zahranicni, Rady.VD_Faktura)
+        End Select
+        Return DocumentSeries.Series.GetFinalSeries(Session, CType(Rada, DocumentSeries.Enums.DocumentType)).Number
     End Function
 
 End Class

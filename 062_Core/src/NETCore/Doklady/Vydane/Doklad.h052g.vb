@@ -4,7 +4,7 @@ Namespace NETCore.Doklady.Vydane
 Partial Public Class Doklad
 
     Partial Public Class CreateOptions
-        ''' <summary>Cislo dokladu zadane pri zalozeni (pohledavka mimo system, 052 PCLDoklady.Add); prazdne = bez cisla.</summary>
+        ''' <summary>Cislo dokladu zadane pri zalozeni (pohledavka mimo system, 052 PCLDoklady.Add); prazdne = dalsi cislo rady druhu dokladu.</summary>
         Public CisloDokladu As String = ""
         ''' <summary>Relace, na jejiz stredisko a sklad se doklad zaklada; Nothing = aktualni relace.</summary>
         Public CSI As CurrentConnection.CurrentSessionInfo = Nothing

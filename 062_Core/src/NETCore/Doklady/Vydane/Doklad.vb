@@ -93,7 +93,7 @@ Public Class Doklad
             cm.Parameters.AddWithValue("@Origin", Options.IDOriginDocument)
             cm.Parameters.AddWithValue("@TypCeny", CInt(Enums.TypCeny.S_Dani))
             Dim NoveID As Integer = CInt(cm.ExecuteScalar)
-            If Options.CisloDokladu <> "" Then ZapsatSloupec(NoveID, "Cislo_Dokladu", Options.CisloDokladu)
+            ZapsatSloupec(NoveID, "Cislo_Dokladu", If(Options.CisloDokladu <> "", Options.CisloDokladu, NoveCislo(Session, NoveID)))
             Return NoveID
         Finally
             Database.Close(cm)
