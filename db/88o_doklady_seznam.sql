@@ -14,7 +14,8 @@ ALTER TABLE DOKLADY ADD
     PRJ_Telefon nvarchar(50) NULL
 GO
 
--- The invoice editor's extra document data (read with a LEFT JOIN, its sub-transport saved).
+-- An issued document's extra data, one row that Core's Doklad makes with the document: the marks
+-- sent by e-mail and receipt printed as invoice, and the invoice editor's sub-transport.
 CREATE TABLE DOKLADY_CustomInfo (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Doklad int NULL,

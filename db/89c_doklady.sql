@@ -1,9 +1,5 @@
--- Documents: the receipt printed as an invoice (Core Doklady.Vydane.Doklad.PrintedAsInvoice, 052
--- Tisk_paragon), the last print form of an issue voucher (038 NETCore Sklad.Vydejka.IDLastReport)
+-- Documents: the last print form of an issue voucher (038 NETCore Sklad.Vydejka.IDLastReport)
 -- and a country's default currency (038 Country.DefaultCurrency).
-ALTER TABLE DOKLADY ADD PrintedAsInvoice int NULL
-GO
-
 CREATE TABLE DOKLADY_Prijemky_Settings (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Doklad int NULL,

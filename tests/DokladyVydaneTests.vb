@@ -40,6 +40,7 @@ Public Class DokladyVydaneTests
         Dim Doklady As String = "(SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")"
         Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN " & Doklady)
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_CustomInfo WHERE ID_Doklad IN " & Doklady)
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt=" & Partner)
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=" & Partner)
         Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", Report)
@@ -96,6 +97,26 @@ Public Class DokladyVydaneTests
             Assert.Equal("Odběratel seznam 052", CStr(R.Cells("Nazev_Firmy").Value))
             Assert.Equal(250.0, CDbl(R.Cells("Castka").Value))
             Assert.Equal(250.0, CDbl(R.Cells("Zbyva_Uhradit").Value))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The list's columns "Odesláno e-mailem" and "Paragon tištěn jako faktura" show what the print
+    ''' windows record through Core's Doklad: an invoice sent by e-mail, and a receipt printed as an
+    ''' invoice that was made without Core (as an import makes it, with no DOKLADY_CustomInfo row).
+    ''' </summary>
+    <Fact>
+    Public Sub VYDANE_DOKL_SEZNAM_ShowsTheSentByEmailAndPrintedAsInvoiceMarks()
+        Dim Odeslana = Faktura("T052E-10")
+        Dim Paragon = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, ID_Stredisko, Datum, Cislo_Dokladu) VALUES (2, 6, @ID, 1, getdate(), N'T052E-11'); SELECT SCOPE_IDENTITY()", Partner))
+        Core.NETCore.Doklady.Vydane.Doklad.SentByEmail(Odeslana) = True
+        Core.NETCore.Doklady.Vydane.Doklad.PrintedAsInvoice(Paragon) = True
+        Using F = Seznam()
+            For Each c In {("T052E-10", "Ano", "Ne"), ("T052E-11", "Ne", "Ano")}
+                Dim R = Najit(F, c.Item1)
+                Assert.Equal(c.Item2, CStr(R.Cells("SentByEmail").Value))
+                Assert.Equal(c.Item3, CStr(R.Cells("PrintedAsInvoice").Value))
+            Next
         End Using
     End Sub
 

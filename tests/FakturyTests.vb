@@ -39,6 +39,7 @@ Public Class FakturyTests
         Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN " & Doklady)
         Value("DELETE FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad IN " & Doklady)
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_CustomInfo WHERE ID_Doklad IN " & Doklady)
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt=" & Partner)
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=" & Partner)
     End Sub
@@ -267,6 +268,41 @@ Public Class FakturyTests
         End Using
         Assert.Single(Shown)
         Assert.Equal("", CStr(Value("SELECT isnull(Poznamka,'') FROM DOKLADY WHERE ID=@ID", ID)))
+    End Sub
+
+    ''' <summary>
+    ''' The sub-transport (a Zásilkovna branch of the invoice's transport) chosen in the invoice
+    ''' editor and saved on OK is chosen again when the editor opens the invoice once more.
+    ''' </summary>
+    <Fact>
+    Public Sub Editor_KeepsTheSavedSubTransport()
+        Dim ID = Faktura()
+        Dim Sluzba = CInt(Value("INSERT INTO DOPRAVA_CIS_SkupinyDoprav (NazevDopravy, Zasilkovna) VALUES (N'Zásilkovna 052', 1); SELECT SCOPE_IDENTITY()"))
+        Dim Doprava = CInt(Value("INSERT INTO DOPRAVA_CIS_SeznamDoprav (NazevDopravy, SkupinaID) VALUES (N'Zásilkovna výdejní místo 052', @ID); SELECT SCOPE_IDENTITY()", Sluzba))
+        Dim Pobocka = CInt(Value("INSERT INTO DOPRAVA_Zasilkovna_Pobocky (Nazev) VALUES (N'Pobočka 052'); SELECT SCOPE_IDENTITY()"))
+        Try
+            For Each Ulozit In {True, False}
+                Using Frm As New IxleZa.Vydej.Doklad_Faktura(ID, False)
+                    Frm.Show()
+                    Application.DoEvents()
+                    Dim Poddoprava = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Frm, "cboDopravaPoddoprava")
+                    If Ulozit Then
+                        Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Frm, "CboDoprava").Value = Doprava
+                        Poddoprava.Value = Pobocka
+                        Find(Of Button)(Frm, "BtnOK").PerformClick()
+                        Application.DoEvents()
+                        Assert.False(Frm.Visible)
+                    Else
+                        Assert.Equal(Pobocka, CInt(Poddoprava.Value))
+                    End If
+                End Using
+            Next
+        Finally
+            Value("DELETE FROM DOPRAVA_Zasilkovna_Pobocky WHERE ID=@ID", Pobocka)
+            Value("DELETE FROM DOPRAVA_CIS_SeznamDoprav WHERE ID=@ID", Doprava)
+            Value("DELETE FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@ID", Sluzba)
+        End Try
+        Assert.Empty(Shown)
     End Sub
 
     ''' <summary>A new invoice of the partner, as PCLDoklady.Add creates it before opening the editor.</summary>

@@ -18,15 +18,31 @@ Partial Public Class Doklad
         Return Val(Sloupec(ID, "PrintedOnFiskal", 0)) = 1
     End Function
 
-    ''' <summary>Doklad byl odeslan e-mailem (ma datum odeslani DOKLADY.Datum_Odeslani).</summary>
+    ''' <summary>Doklad byl odeslan e-mailem (DOKLADY_CustomInfo.SentByEmail = 1).</summary>
     Public Shared Property SentByEmail(ByVal ID As Integer) As Boolean
         Get
-            Return Not IsDBNull(Sloupec(ID, "Datum_Odeslani", DBNull.Value))
+            Return Val(CustomInfo(ID, "SentByEmail") & "") = 1
         End Get
         Set(ByVal value As Boolean)
-            ZapsatSloupec(ID, "Datum_Odeslani", If(value, CObj(Now), DBNull.Value))
+            ZapsatCustomInfo(ID, "SentByEmail", If(value, 1, 0))
         End Set
     End Property
+
+    ''' <summary>Udaj Nazev z radku DOKLADY_CustomInfo dokladu ID; bez radku Nothing.</summary>
+    Private Shared Function CustomInfo(ByVal ID As Integer, ByVal Nazev As String) As Object
+        Return Database.Hodnota("SELECT " & Nazev & " FROM DOKLADY_CustomInfo WHERE ID_Doklad=@ID", "@ID", ID)
+    End Function
+
+    ''' <summary>Zapise Hodnota do sloupce Nazev radku DOKLADY_CustomInfo dokladu ID (radek se zalozi, neni-li).</summary>
+    Private Shared Sub ZapsatCustomInfo(ByVal ID As Integer, ByVal Nazev As String, ByVal Hodnota As Object)
+        ZalozitCustomInfo(ID)
+        Database.Execute("UPDATE DOKLADY_CustomInfo SET " & Nazev & "=@H WHERE ID_Doklad=@ID", "@H", Hodnota, "@ID", ID)
+    End Sub
+
+    ''' <summary>Zalozi radek DOKLADY_CustomInfo dokladu ID, neni-li (editory do nej ukladaji poddopravu).</summary>
+    Private Shared Sub ZalozitCustomInfo(ByVal ID As Integer)
+        Database.Execute("IF NOT EXISTS (SELECT ID FROM DOKLADY_CustomInfo WHERE ID_Doklad=@ID) INSERT INTO DOKLADY_CustomInfo (ID_Doklad) VALUES (@ID)", "@ID", ID)
+    End Sub
 
     ''' <summary>Doklad je stornovany (DOKLADY.Je_Storno = 1).</summary>
     Public Shared Function StornoDocumentSimple(ByVal ID As Integer) As Boolean
@@ -169,6 +185,7 @@ Partial Public Class Doklad
             Database.Close(cm)
         End Try
         If NoveID < 1 Then Return -1
+        ZalozitCustomInfo(NoveID)
         If Polozky Then
             Dim Znamenko As String = If(Negate, "-1", "1")
             cm = New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_DruhPohybu, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_OriginItem) " &

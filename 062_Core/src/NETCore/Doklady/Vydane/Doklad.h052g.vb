@@ -10,13 +10,13 @@ Partial Public Class Doklad
         Public CSI As CurrentConnection.CurrentSessionInfo = Nothing
     End Class
 
-    ''' <summary>Paragon byl vytisten jako faktura (DOKLADY.PrintedAsInvoice; 052 Tisk_Paragon).</summary>
+    ''' <summary>Paragon byl vytisten jako faktura (DOKLADY_CustomInfo.PrintedAsInvoice; 052 Tisk_Paragon).</summary>
     Public Shared Property PrintedAsInvoice(ByVal ID As Integer) As Boolean
         Get
-            Return Val(Sloupec(ID, "PrintedAsInvoice", 0) & "") <> 0
+            Return Val(CustomInfo(ID, "PrintedAsInvoice") & "") <> 0
         End Get
         Set(ByVal value As Boolean)
-            ZapsatSloupec(ID, "PrintedAsInvoice", If(value, 1, 0))
+            ZapsatCustomInfo(ID, "PrintedAsInvoice", If(value, 1, 0))
         End Set
     End Property
 

@@ -93,6 +93,7 @@ Public Class Doklad
             cm.Parameters.AddWithValue("@Origin", Options.IDOriginDocument)
             cm.Parameters.AddWithValue("@TypCeny", CInt(Enums.TypCeny.S_Dani))
             Dim NoveID As Integer = CInt(cm.ExecuteScalar)
+            ZalozitCustomInfo(NoveID)
             If Options.CisloDokladu <> "" Then ZapsatSloupec(NoveID, "Cislo_Dokladu", Options.CisloDokladu)
             Return NoveID
         Finally
