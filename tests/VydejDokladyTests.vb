@@ -7,7 +7,8 @@ Imports Core.NETCore.Doklady.Vydane
 ''' 052 Vydej, documents made through PCLDoklady as 020's MapClasses hands it to Core
 ''' (Doklad.SetNew): the document-kind dialog frmAddDoklad, the advance-invoice and
 ''' receipt editors with an item added through their item list (ctlPolozkyDokladu), saved on OK and
-''' reopened through Doklad.GetNew.Open; the receipt printed and paid in Tisk_Paragon; Storno's refusals.
+''' reopened through Doklad.GetNew.Open; the receipt printed and paid in Tisk_Paragon; Storno's refusals;
+''' an invoice made from VYDANE_DOKL_SEZNAM's list with a goods item typed by its group's code.
 ''' </summary>
 <Collection("Start")>
 Public Class VydejDokladyTests
@@ -22,6 +23,8 @@ Public Class VydejDokladyTests
     Private Editor As Action(Of Form)
     ''' <summary>What is done in the receipt print Tisk_Paragon when it opens.</summary>
     Private Tisk As Action(Of Form)
+    ''' <summary>The product code that the goods item's dialog types.</summary>
+    Private Kod As String
     Private ReadOnly Predtim As IxlezaInterface_Doklady = Doklad.GetNew
 
     Public Sub New(Fixture As StartFixture)
@@ -48,7 +51,8 @@ Public Class VydejDokladyTests
     ''' <summary>
     ''' Runs Action; each modal window it opens is handled once: frmAddDoklad picks Volba for the
     ''' partner, an editor runs Editor, the receipt print runs Tisk, a text item's dialog enters a
-    ''' service of 2 x 150, a message box is noted and answered Yes, any other window is closed.
+    ''' service of 2 x 150, a goods item's dialog types Kod and enters 2 x 150 (cancelled if it is
+    ''' refused), a message box is noted and answered Yes, any other window is closed.
     ''' </summary>
     Private Sub Ridit(Action As Action)
         Dim Videno As New List(Of Form)
@@ -68,7 +72,10 @@ Public Class VydejDokladyTests
 
     Private Sub Krok(f As Form)
         If TypeOf f Is IxleZa.Vydej.frmAddDoklad Then
-            Assert.Equal(Partner, Find(Of Ixleza.Partneri.ctlPartner)(f, "AX_Zakaznik1").IDKontakt)
+            Dim Zakaznik = Find(Of Ixleza.Partneri.ctlPartner)(f, "AX_Zakaznik1")
+            ' Without a partner given the customer is searched by name.
+            If Zakaznik.IDKontakt = -1 Then Napsat(Find(Of Control)(Zakaznik, "TxtHledatFirmu"), "T052G odběratel")
+            Assert.Equal(Partner, Zakaznik.IDKontakt)
             Find(Of RadioButton)(f, Volba).Checked = True
             Find(Of Button)(f, "BtnOK").PerformClick()
         ElseIf TypeOf f Is IxleZa.Vydej.Tisk_Paragon Then
@@ -83,6 +90,17 @@ Public Class VydejDokladyTests
             Ceny.Mnozstvi = 2
             Ceny.CenaMO = 150
             Find(Of Button)(f, "BtnOK").PerformClick()
+        ElseIf TypeOf f Is IxleZa.Vydej.Add_Polozka_Zbozi Then
+            Napsat(Find(Of Core.ctlProductGroup)(f, "CtlProductGroup1").Controls.OfType(Of TextBox).Single, Kod)
+            Dim Ceny = Find(Of IxleZa.Vydej.ctlCeny)(f, "CtlCeny1")
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboSazbaDPH").Value = 1
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboMJednotky").Value = 3
+            Ceny.Mnozstvi = 2
+            ' On to the price: leaving the quantity checks it against the stock.
+            Find(Of Control)(Ceny, "nm_MJ_PredSlevou_BezDPH").Focus()
+            Ceny.CenaMO = 150
+            Find(Of Button)(f, "BtnOK").PerformClick()
+            If f.Visible Then Find(Of Button)(f, "BtnStorno").PerformClick()
         ElseIf f.GetType.Name.Contains("MessageBox") Then
             Zpravy.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
             f.DialogResult = DialogResult.Yes
@@ -92,6 +110,13 @@ Public Class VydejDokladyTests
             Zpravy.Add(f.GetType.Name & ": " & f.Text)
             f.Close()
         End If
+    End Sub
+
+    ''' <summary>Types Text into the field and presses Enter.</summary>
+    Private Shared Sub Napsat(Pole As Control, Text As String)
+        Pole.Text = Text
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Pole, {New KeyEventArgs(Keys.Enter)})
+        Application.DoEvents()
     End Sub
 
     ''' <summary>The editor's item list: a text item added through its dialog, then the note typed.</summary>
@@ -212,5 +237,46 @@ Public Class VydejDokladyTests
         Next
         Assert.Single(Zpravy)
         Assert.Equal({GetType(IxleZa.Vydej.Doklad_Storno)}, Dialogy)
+    End Sub
+
+    ''' <summary>
+    ''' VYDANE_DOKL_SEZNAM's Add, the customer searched in frmAddDoklad, OK; in the invoice's item list
+    ''' AddZbozi, the product group's code typed (Add_Polozka_Zbozi, Core ctlProductGroup): the item is
+    ''' saved with the group's product that has a stock card in the session's warehouse.
+    ''' </summary>
+    <Fact>
+    Public Sub VYDANE_DOKL_SEZNAM_Add_TakesAGoodsItemByItsGroupsCode()
+        Kod = "T052G-6204"
+        Dim Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'T052G-6204') SELECT SCOPE_IDENTITY()"))
+        Dim Produkty = "(SELECT ID FROM SKLAD_Produkty WHERE ID_Parent=@ID)"
+        Try
+            ' Two products of the group, coded by their ID; only the second has stock in warehouse 1.
+            Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent) VALUES (2, @ID); INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent) VALUES (2, @ID)", Skupina)
+            Value("UPDATE SKLAD_Produkty SET Kod_Zbozi=CAST(ID AS varchar(20)) WHERE ID_Parent=@ID", Skupina)
+            Dim Skladem = CInt(Value("SELECT max(ID) FROM SKLAD_Produkty WHERE ID_Parent=@ID", Skupina))
+            Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, 10, 40)", Skladem)
+            Dim Polozka As Object = Nothing
+            Editor = Sub(f)
+                         ClickTool(Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(f, "Synaptic_Vydej_Polozky1"), "AddZbozi")
+                         Polozka = Value("SELECT ID_Produkt FROM DOKLADY_Polozky WHERE ID_Typ=1 AND Mnozstvi_Vydej=2 AND Cena_MJ_PoSleve=150 AND ID_Doklad=(SELECT max(ID) FROM DOKLADY WHERE ID_Kontakt=@ID)", Partner)
+                         Find(Of Button)(f, "BtnStorno").PerformClick()
+                     End Sub
+            Volba = "Opt_Type_1"
+            MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
+            Using L = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
+                Ridit(Sub() ClickTool(Find(Of IxleZa.Vydej.ctlDoklady)(L, "Vydej_Seznam_Doklady1"), "Add"))
+            End Using
+            Assert.Equal(Skladem, CInt(Polozka))
+            Assert.Empty(Zpravy)
+        Finally
+            Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt IN " & Produkty & "; DELETE FROM SKLAD_Produkty WHERE ID IN " & Produkty & " OR ID=@ID", Skupina)
+        End Try
+    End Sub
+
+    ''' <summary>Clicks the tool Key of Owner's toolbar as the toolbar does.</summary>
+    Private Shared Sub ClickTool(Owner As Control, Key As String)
+        Dim Bar = DirectCast(Owner.GetType.GetProperty("UltraToolbarsManager1", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Owner), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+        GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
+        Application.DoEvents()
     End Sub
 End Class

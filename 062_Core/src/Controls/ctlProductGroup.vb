@@ -80,10 +80,15 @@ Public Class ctlProductGroup
         End Set
     End Property
 
-    ''' <summary>Najde skupinu podle zadaneho kodu a nastavi IDPodprodukt a IDSkupina.</summary>
+    ''' <summary>
+    ''' Najde skupinu podle zadaneho kodu a nastavi IDPodprodukt a IDSkupina. S GetPodprodukt vybere
+    ''' kod skupiny produkt teto skupiny (ID_Parent), prednostne ten se skladovou kartou v IDSklad,
+    ''' a vlastni kod produktu produkt sam.
+    ''' </summary>
     Public Sub Hledat()
-        Dim cm As New SqlCommand("SELECT TOP 1 ID, ID_Parent FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod", NETCore.Database.Connection)
+        Dim cm As New SqlCommand(If(GetPodprodukt, "SELECT TOP 1 P.ID, P.ID_Parent FROM SKLAD_Produkty P LEFT JOIN SKLAD_Produkty S ON S.ID=P.ID_Parent WHERE P.Kod_Zbozi=@Kod OR S.Kod_Zbozi=@Kod ORDER BY CASE WHEN S.Kod_Zbozi=@Kod THEN 0 ELSE 1 END, CASE WHEN EXISTS (SELECT ID FROM SKLAD_Karty WHERE ID_Produkt=P.ID AND ID_Sklad=@Sklad) THEN 0 ELSE 1 END, P.ID", "SELECT TOP 1 ID, ID_Parent FROM SKLAD_Produkty WHERE Kod_Zbozi=@Kod"), NETCore.Database.Connection)
         cm.Parameters.AddWithValue("@Kod", TxtKod.Text.Trim)
+        cm.Parameters.AddWithValue("@Sklad", IDSklad)
         Dim rd As SqlDataReader = cm.ExecuteReader()
         Dim id As Integer = -1
         If rd.Read() Then
