@@ -61,8 +61,9 @@ CREATE TABLE DOKLADY_CIS_Druh_Prijmu (
 )
 GO
 
--- The kinds a new transfer starts with (FrmPrevod: issue 203, receipt 12).
-INSERT INTO DOKLADY_CIS_Druh_Vydeje (ID, Nazev, Statistiky) VALUES (1, N'Běžný výdej', 1), (203, N'Interní převod', 0)
+-- The kinds a new transfer starts with (FrmPrevod: issue 203, receipt 12), and the issue kinds of
+-- an invoice's and a credit note's stock note (Core Doklady.Vydane.Doklad.ZapsatNaSklad: 1, 101).
+INSERT INTO DOKLADY_CIS_Druh_Vydeje (ID, Nazev, Statistiky) VALUES (1, N'Běžný výdej', 1), (101, N'Dobropis', 1), (203, N'Interní převod', 0)
 INSERT INTO DOKLADY_CIS_Druh_Prijmu (ID, Nazev) VALUES (1, N'Běžný příjem'), (12, N'Převod ze skladu')
 GO
 

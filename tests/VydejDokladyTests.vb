@@ -192,6 +192,30 @@ Public Class VydejDokladyTests
     End Sub
 
     ''' <summary>
+    ''' An invoice of 2 pieces of a product, opened through Doklad.GetNew.Open (Doklad_Faktura) and
+    ''' closed with OK, Yes to the write-off: a stock note of the usual issue kind (1) holds the item,
+    ''' posted on the product's card, and the card is lowered (10 to 8).
+    ''' </summary>
+    <Fact>
+    Public Sub Open_OKWithYesWritesTheInvoiceOffTheCard()
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (2, N'T052G-1') SELECT SCOPE_IDENTITY()"))
+        Dim Karta = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, 10, 40) SELECT SCOPE_IDENTITY()", Produkt))
+        Try
+            Dim ID = Doklad.Create(New Doklad.CreateOptions With {.DruhDokladu = Enums.Druhy.Faktura, .IDPartner = Partner, .IDPrijemce = Partner})
+            Polozka.CreateItemOtherCurrency(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, ID, Produkt, -1, -1, 2, "", 40, 100, 100, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+            Doklad.PrepocetDokladu(ID)
+            Editor = Sub(f) Find(Of Button)(f, "BtnOK").PerformClick()
+            Ridit(Sub() Doklad.GetNew.Open(ID))
+            Assert.Single(Zpravy)
+            Assert.Equal(1, CInt(Value("SELECT P.ID_DruhVydeje FROM DOKLADY_Prijemky P JOIN DOKLADY_Polozky I ON I.ID_Prijemka=P.ID WHERE I.ID_Doklad=@ID AND I.ID_SkladKarta=" & Karta & " AND I.PrijmutoNaSklad=1", ID)))
+            Assert.Equal(8.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+        Finally
+            Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", Karta)
+            Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID", Produkt)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' PCLDoklady.Storno refuses a paid invoice with a message and no storno dialog; a paid receipt
     ''' goes on to the storno dialog (Doklad_Storno), which closed without OK stornoes nothing.
     ''' </summary>

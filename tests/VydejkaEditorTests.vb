@@ -203,6 +203,39 @@ Public Class VydejkaEditorTests
         Assert.Single(Zpravy)
     End Sub
 
+    ''' <summary>
+    ''' The item list's Zapsat (ctlPolozkyVydejky.ZapsatNaSklad) in a new note from VYDEJKY's Add issues
+    ''' its item from the product's card (10 to 7); a second note asking more than the card then holds
+    ''' is refused with the database's marker ##TR_2001## turned into the program's message, and the
+    ''' card keeps its stock.
+    ''' </summary>
+    <Fact>
+    Public Sub VYDEJKY_Zapsat_IssuesFromTheCardAndRefusesAShortage()
+        Produkt("T052F-3", 10)
+        Dim Stav = Function() CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karty.Last))
+        Dim Tlacitko = "BtnOK"
+        Editor = Sub(f)
+                     Polozky(f).Add(Core.NETCore.Doklady.Vydane.Enums.TypPolozky.Zbozi)
+                     ClickTool(Polozky(f), "Zapsat")
+                     Find(Of Button)(f, Tlacitko).PerformClick()
+                 End Sub
+        Using F = New IxleZa.Vydej.frmVydejky
+            F.Show()
+            Application.DoEvents()
+            Zbozi.Enqueue(("T052F-3", 3, 150))
+            Ridit(Sub() ClickTool(Find(Of IxleZa.Vydej.ctlVydejky)(F, "AX_Seznam_Vydejky1"), "Add"))
+            Assert.Equal(7.0, Stav())
+            Assert.Equal(1, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID AND PrijmutoNaSklad=1 AND Mnozstvi_Vydej=3", Karty.Last)))
+            Assert.DoesNotContain(Zpravy, Function(z) z.StartsWith("Pro vyskladnění"))
+
+            Zbozi.Enqueue(("T052F-3", 8, 150))
+            Tlacitko = "BtnStorno"
+            Ridit(Sub() ClickTool(Find(Of IxleZa.Vydej.ctlVydejky)(F, "AX_Seznam_Vydejky1"), "Add"))
+        End Using
+        Assert.Single(Zpravy, Function(z) z.StartsWith("Pro vyskladnění není dostatečná zásoba."))
+        Assert.Equal(7.0, Stav())
+    End Sub
+
     ''' <summary>PCLVydejky.Add with the partner list cancelled makes no delivery note and gives -1.</summary>
     <Fact>
     Public Sub PCLVydejky_Add_WithoutAPartnerMakesNoNote()

@@ -186,6 +186,7 @@ Public Class Rewriter
             Case "CREATE", "ALTER"
                 Res.IsDdl = True : Ddl = True
                 If Tok(1).Is_("TABLE") Then Return If(first = "CREATE", CreateTable(2, IsTemp(Tok(2))), AlterTable())
+                If Tok(1).Is_("TRIGGER") Then Return CreateTrigger()
                 If FindTop(1, Math.Min(Tl.Count, 5), "INDEX") > 0 Then Return CreateIndex()
                 Return Range(0, Tl.Count)
             Case "DROP", "TRUNCATE"
@@ -208,6 +209,34 @@ Public Class Rewriter
             If d <> "" Then defs.Add(d)
         Next
         Return "create " & If(temp, "temp ", "") & "table " & name & " (" & String.Join(", ", defs) & ")"
+    End Function
+
+    ''' <summary>
+    ''' CREATE TRIGGER name ON table AFTER|FOR event AS body: a PostgreSQL statement trigger whose
+    ''' transition tables are named inserted and deleted, running the body as a PL/pgSQL function.
+    ''' RAISERROR raises its message and ROLLBACK SQL Server's own: either undoes the statement.
+    ''' </summary>
+    Private Function CreateTrigger() As String
+        Dim onAt = FindTop(2, Tl.Count, "ON"), asAt = FindTop(2, Tl.Count, "AS")
+        Dim name = Range(2, onAt), ev = Tok(asAt - 1).Text.ToLowerInvariant()
+        Dim body = String.Concat(New BatchParser(Tl.GetRange(asAt + 1, Tl.Count - asAt - 1)).ParseAll().Select(AddressOf PlPgSql))
+        Return "create or replace function " & name & "() returns trigger language plpgsql as $ixl$ begin " & body & "return null; end $ixl$; " &
+               "create or replace trigger " & Ident(Tok(onAt - 1).Value) & " after " & ev & " on " & Range(onAt + 1, asAt - 2) & " referencing" &
+               If(ev = "delete", "", " new table as inserted") & If(ev = "insert", "", " old table as deleted") & " for each statement execute function " & name & "()"
+    End Function
+
+    ''' <summary>A trigger's statement (BEGIN..END, IF/ELSE, RAISERROR, ROLLBACK, RETURN, SET or DML) in PL/pgSQL.</summary>
+    Private Shared Function PlPgSql(s As Stmt) As String
+        If s Is Nothing Then Return ""
+        If s.Kind = "BLOCK" Then Return String.Concat(s.Items.Select(AddressOf PlPgSql))
+        If s.Kind = "IF" Then Return "if " & Rewrite(s.Cond, Nothing).Sql & " then " & PlPgSql(s.A) & " else " & PlPgSql(s.B) & " end if; "
+        Select Case s.Toks(0).Upper
+            Case "RAISERROR" : Return "raise exception '%', '" & s.Toks.First(Function(t) t.Kind = TokKind.Str).Value.Replace("'", "''") & "'; "
+            Case "ROLLBACK" : Return "raise exception 'The transaction ended in the trigger. The batch has been aborted.'; "
+            Case "RETURN" : Return "return null; "
+            Case "SET" : Return ""
+            Case Else : Return Rewrite(s.Toks, Nothing).Sql & "; "
+        End Select
     End Function
 
     Private Function ColumnOrConstraint(a As Integer, b As Integer) As String

@@ -122,17 +122,31 @@ Public Class Doklad
 
     ''' <summary>
     ''' Polozky dokladu, ktere jeste nejsou na skladovem dokladu, zapise na novou vydejku skladu
-    ''' relace (vydejka patri k dokladu). Vraci, zda je doklad zapsany (i kdyz nebylo co zapsat), jak to
-    ''' cte editor dokladu.
+    ''' relace (vydejka patri k dokladu; druh Dobropis, kdyz je Zpracovat - dobropis -, jinak BeznyVydej)
+    ''' a polozky zbozi (ne sluzby, slevy ani korekce ceny) zapise na kartu jako 052 ctlPolozkyVydejky
+    ''' (ID_SkladKarta, PrijmutoNaSklad = 1; stav karty pohne databaze). Vraci, zda je doklad zapsany (i
+    ''' kdyz nebylo co zapsat), jak to cte editor dokladu; polozka odmitnuta databazi (nedostatek zasoby)
+    ''' se ohlasi a da False.
     ''' </summary>
     Public Shared Function ZapsatNaSklad(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal Zpracovat As Boolean) As Boolean
-        Dim Polozky As DataTable = Database.Tabulka("SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", "@ID", ID)
+        Dim Polozky As DataTable = Database.Tabulka("SELECT ID, ID_Produkt, ID_Typ FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", "@ID", ID)
         If Polozky.Rows.Count = 0 Then Return True
         Dim IDPartner As Integer = CInt(Val(Sloupec(ID, "ID_Kontakt") & ""))
-        Dim IDVydejka As Integer = Warehouse.Vydejka.Create(Session, IDPartner, IDPartner, Warehouse.Enums.DruhVydeje.VratkaOdZakaznika, Session.IDSklad, False, -1)
+        Dim IDVydejka As Integer = Warehouse.Vydejka.Create(Session, IDPartner, IDPartner, If(Zpracovat, Warehouse.Enums.DruhVydeje.Dobropis, Warehouse.Enums.DruhVydeje.BeznyVydej), Session.IDSklad, False, -1)
+        If IDVydejka < 1 Then Return False
         Database.Execute("UPDATE DOKLADY_Polozky SET ID_Prijemka=@Vydejka WHERE ID_Doklad=@ID AND isnull(ID_Prijemka,0)<1", "@Vydejka", IDVydejka, "@ID", ID)
         Warehouse.Vydejka.IDDoklad(IDVydejka) = ID
-        Return IDVydejka > 0
+        Dim Zapsano As Boolean = True
+        For Each Polozka As DataRow In Polozky.Select("ID_Produkt > 0 AND ID_Typ = " & CInt(Enums.TypPolozky.Zbozi))
+            Try
+                Database.Execute("UPDATE DOKLADY_Polozky SET ID_SkladKarta=@Karta, PrijmutoNaSklad=1 WHERE ID=@ID",
+                                 "@Karta", Warehouse.SkladoveKarty.Karta.GetID(CInt(Polozka("ID_Produkt")), Warehouse.Vydejka.IDSklad(IDVydejka), True), "@ID", Polozka("ID"))
+            Catch ex As SqlException
+                NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+                Zapsano = False
+            End Try
+        Next
+        Return Zapsano
     End Function
 
     ''' <summary>Ridic rozvozu dokladu (DOKLADY.Rozvoz_IDRidic); -1 bez ridice.</summary>
