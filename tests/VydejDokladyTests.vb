@@ -281,26 +281,19 @@ Public Class VydejDokladyTests
             Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, 10, 40)", Skladem)
             Dim Polozka As Object = Nothing
             Editor = Sub(f)
-                         ClickTool(Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(f, "Synaptic_Vydej_Polozky1"), "AddZbozi")
+                         VydejkaEditorTests.ClickTool(Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(f, "Synaptic_Vydej_Polozky1"), "AddZbozi")
                          Polozka = Value("SELECT ID_Produkt FROM DOKLADY_Polozky WHERE ID_Typ=1 AND Mnozstvi_Vydej=2 AND Cena_MJ_PoSleve=150 AND ID_Doklad=(SELECT max(ID) FROM DOKLADY WHERE ID_Kontakt=@ID)", Partner)
                          Find(Of Button)(f, "BtnStorno").PerformClick()
                      End Sub
             Volba = "Opt_Type_1"
             MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
             Using L = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
-                Ridit(Sub() ClickTool(Find(Of IxleZa.Vydej.ctlDoklady)(L, "Vydej_Seznam_Doklady1"), "Add"))
+                Ridit(Sub() VydejkaEditorTests.ClickTool(Find(Of IxleZa.Vydej.ctlDoklady)(L, "Vydej_Seznam_Doklady1"), "Add"))
             End Using
             Assert.Equal(Skladem, CInt(Polozka))
             Assert.Empty(Zpravy)
         Finally
             Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt IN " & Produkty & "; DELETE FROM SKLAD_Produkty WHERE ID IN " & Produkty & " OR ID=@ID", Skupina)
         End Try
-    End Sub
-
-    ''' <summary>Clicks the tool Key of Owner's toolbar as the toolbar does.</summary>
-    Private Shared Sub ClickTool(Owner As Control, Key As String)
-        Dim Bar = DirectCast(Owner.GetType.GetProperty("UltraToolbarsManager1", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Owner), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
-        GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
-        Application.DoEvents()
     End Sub
 End Class

@@ -61,7 +61,7 @@ Public Class VydejkaEditorTests
         Return ID
     End Function
 
-    Private Shared Sub ClickTool(Owner As Control, Key As String)
+    Friend Shared Sub ClickTool(Owner As Control, Key As String)
         Dim Bar = DirectCast(Owner.GetType.GetProperty("UltraToolbarsManager1", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Owner), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
         GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
         Application.DoEvents()

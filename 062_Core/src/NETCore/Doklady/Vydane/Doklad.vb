@@ -141,7 +141,7 @@ Public Class Doklad
         For Each Polozka As DataRow In Polozky.Select("ID_Produkt > 0 AND ID_Typ = " & CInt(Enums.TypPolozky.Zbozi))
             Try
                 Database.Execute("UPDATE DOKLADY_Polozky SET ID_SkladKarta=@Karta, PrijmutoNaSklad=1 WHERE ID=@ID",
-                                 "@Karta", Warehouse.SkladoveKarty.Karta.GetID(CInt(Polozka("ID_Produkt")), Warehouse.Vydejka.IDSklad(IDVydejka), True), "@ID", Polozka("ID"))
+                                 "@Karta", Warehouse.SkladoveKarty.Karta.GetID(CInt(Polozka("ID_Produkt")), Session.IDSklad, True), "@ID", Polozka("ID"))
             Catch ex As SqlException
                 NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
                 Zapsano = False
