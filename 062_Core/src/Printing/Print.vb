@@ -32,10 +32,13 @@ Public Module Print
     End Function
 
     ''' <summary>
-    ''' Nahled tiskopisu DocID s vyberem Qry (vzorec vyberu zaznamu sestavy) v okne prohlizece.
+    ''' Nahled tiskopisu DocID s vyberem Qry v okne prohlizece. Hole ID vybere zaznam s timto ID
+    ''' prvni tabulky sestavy (jako CreatePDF); vzorec vyberu zaznamu se pouzije, jak je.
     ''' </summary>
     Public Sub NahledTisk(ByVal DocID As Integer, ByVal Qry As String, Optional ByVal Qry2 As String = "", Optional ByVal Qry3 As String = "", Optional ByVal Qry4 As String = "", Optional ByVal Qry5 As String = "", Optional ByVal Printer As String = "", Optional ByVal Type As QryType = QryType.Report, Optional ByVal DocName As String = "")
         Dim Report = IO.GetReport(DocID)
+        Dim ID As Integer
+        If Integer.TryParse(Trim(Qry & ""), ID) Then Qry = "{" & Report.Database.Tables.Select(Function(t) t.Name).FirstOrDefault & ".ID}=" & ID
         Report.RecordSelectionFormula = Qry
         Dim Viewer As New CrystalDecisions.Windows.Forms.CrystalReportViewer With {.Dock = DockStyle.Fill}
         Dim F As New Form With {.Text = DocName, .Width = 800, .Height = 600}
