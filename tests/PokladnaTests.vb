@@ -6,7 +6,8 @@ Imports IxleZa.Pokladna
 ''' <summary>
 ''' Menu keys PRIJMOVE_DOKLADY, VYDAJOVE_DOKLADY and POKLADNY_KNIHA and the tools Pokladna and
 ''' FMKontrola (IxleZa.Pokladna) through 017's own code on the SQL Server stand-in: the voucher
-''' lists, the cash book with its balance, the user's till and the fiscal control list.
+''' lists, the cash book with its balance, the user's till, the fiscal control list and an income
+''' voucher's print preview on db/'s print form.
 ''' </summary>
 <Collection("Start")>
 Public Class PokladnaTests
@@ -240,13 +241,8 @@ Public Class PokladnaTests
         ' PRIJMOVE_DOKLADY "Přijem" and VYDAJOVE_DOKLADY "Výdaj", through the voucher interface that
         ' MapClasses hands in, opened inside the main window (the user's setting): each voucher is
         ' written for the partner found on its dialog and shows in the cash book.
-        Core.NETCore.Pokladna.PokladniDoklad.SetNew(PCLPokladniDoklady.GetInterface)
         Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Vlastnik) VALUES (N'Partner Pokladna', 0, 1); SELECT SCOPE_IDENTITY()"))
-        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
-        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
-        ' The language the start sets after login (the dialogs' texts are looked up in it).
-        Dim Jazyk = Ixleza.Controls.TSaver.ActiveLanguage
-        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+        Dim Jazyk = VHlavnimOkne()
         Try
             Using Seznam = Open(New FrmSeznam_PrijmoveDoklady)
                 Tool(Seznam, "Přijem").PerformClick()
@@ -269,9 +265,61 @@ Public Class PokladnaTests
                 Assert.Contains("Nákup 017", Seznam)
             End Using
         Finally
-            Ixleza.Controls.TSaver.ActiveLanguage = Jazyk
-            Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
+            ZHlavnihoOkna(Jazyk)
             Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The voucher interface as MapClasses hands it in, the user's setting that opens windows inside
+    ''' the main window and the language the start sets after login (the dialogs' texts are looked up
+    ''' in it); gives the language before, which ZHlavnihoOkna sets back with the setting.
+    ''' </summary>
+    Private Shared Function VHlavnimOkne() As Ixleza.Controls.TSaver.Languages
+        Core.NETCore.Pokladna.PokladniDoklad.SetNew(PCLPokladniDoklady.GetInterface)
+        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        VHlavnimOkne = Ixleza.Controls.TSaver.ActiveLanguage
+        Ixleza.Controls.TSaver.ActiveLanguage = Ixleza.Controls.TSaver.Languages.cs
+    End Function
+
+    Private Shared Sub ZHlavnihoOkna(Jazyk As Ixleza.Controls.TSaver.Languages)
+        Ixleza.Controls.TSaver.ActiveLanguage = Jazyk
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
+    End Sub
+
+    ''' <summary>
+    ''' PRIJMOVE_DOKLADY, an income voucher opened from the list (Otevřít, Add_PrijmovyDoklad), Tisk and
+    ''' in the print window (Tisk_PrijmovyDoklad) the preview on the print form that db/ gives print
+    ''' group 20: it lists that voucher and not another one.
+    ''' </summary>
+    <Fact>
+    Public Sub PrijmoveDoklady_PreviewOfAVoucherShowsThatVoucher()
+        Dim Tisknuty = Voucher(1, 150, "Tržba náhled")
+        Voucher(1, 60, "Tržba jiná")
+        Dim Nahled As List(Of Integer) = Nothing
+        Dim Jazyk = VHlavnimOkne()
+        Try
+            Using Seznam = Open(New FrmSeznam_PrijmoveDoklady)
+                Dim Grd = Find(Of UltraGrid)(Seznam, "Grd")
+                Grd.Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = Tisknuty).Selected = True
+                Tool(Seznam, "Otevřít").PerformClick()
+                ' Tisk opens the print window modally; once shown it previews and is closed.
+                Using Tick As New Timer With {.Interval = 100}
+                    AddHandler Tick.Tick, Sub()
+                                              Dim Tisk = Application.OpenForms.OfType(Of Tisk_PrijmovyDoklad).FirstOrDefault(Function(f) f.Visible)
+                                              If Tisk Is Nothing OrElse Nahled IsNot Nothing Then Return
+                                              Klik(Find(Of Control)(Tisk, "btnPreview"))
+                                              Nahled = VydejDokladyTests.Nahledu()
+                                              Tisk.Close()
+                                          End Sub
+                    Tick.Start()
+                    Find(Of Ixleza.Controls.IStandardButton)(Application.OpenForms.OfType(Of Add_PrijmovyDoklad).Last, "btnTisk").PerformClick()
+                End Using
+            End Using
+        Finally
+            ZHlavnihoOkna(Jazyk)
+        End Try
+        Assert.Equal({Tisknuty}, Nahled)
     End Sub
 End Class

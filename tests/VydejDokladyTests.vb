@@ -8,7 +8,8 @@ Imports Core.NETCore.Doklady.Vydane
 ''' (Doklad.SetNew): the document-kind dialog frmAddDoklad, the advance-invoice and
 ''' receipt editors with an item added through their item list (ctlPolozkyDokladu), saved on OK and
 ''' reopened through Doklad.GetNew.Open; the receipt printed and paid in Tisk_Paragon; Storno's refusals;
-''' an invoice made from VYDANE_DOKL_SEZNAM's list with a goods item typed by its group's code.
+''' an invoice made from VYDANE_DOKL_SEZNAM's list with a goods item typed by its group's code;
+''' an invoice's print preview (Tisk_Faktura) on db/'s print form.
 ''' </summary>
 <Collection("Start")>
 Public Class VydejDokladyTests
@@ -21,7 +22,7 @@ Public Class VydejDokladyTests
     Private Volba As String
     ''' <summary>What is done in a document editor when it opens.</summary>
     Private Editor As Action(Of Form)
-    ''' <summary>What is done in the receipt print Tisk_Paragon when it opens.</summary>
+    ''' <summary>What is done in the receipt print Tisk_Paragon or the invoice print Tisk_Faktura when it opens.</summary>
     Private Tisk As Action(Of Form)
     ''' <summary>The product code that the goods item's dialog types.</summary>
     Private Kod As String
@@ -78,7 +79,7 @@ Public Class VydejDokladyTests
             Assert.Equal(Partner, Zakaznik.IDKontakt)
             Find(Of RadioButton)(f, Volba).Checked = True
             Find(Of Button)(f, "BtnOK").PerformClick()
-        ElseIf TypeOf f Is IxleZa.Vydej.Tisk_Paragon Then
+        ElseIf TypeOf f Is IxleZa.Vydej.Tisk_Paragon OrElse TypeOf f Is IxleZa.Vydej.Tisk_Faktura Then
             Tisk(f)
         ElseIf TypeOf f Is IxleZa.Vydej.Doklad_Storno Then
             Editor(f)
@@ -295,5 +296,48 @@ Public Class VydejDokladyTests
         Finally
             Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt IN " & Produkty & "; DELETE FROM SKLAD_Produkty WHERE ID IN " & Produkty & " OR ID=@ID", Skupina)
         End Try
+    End Sub
+
+    ''' <summary>The IDs of the rows that the last print preview (Core Printing.Print.NahledTisk) shows; the preview is closed.</summary>
+    Friend Shared Function Nahledu() As List(Of Integer)
+        Using Okno = Application.OpenForms.Cast(Of Form).Last(Function(x) x.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer).Any)
+            Dim Viewer = Okno.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer).Single
+            Return DirectCast(Viewer.Grid.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("ID"))).ToList
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' VYDANE_DOKL_SEZNAM, an invoice opened from the list (Edit, Doklad_Faktura), btnPrint and in the
+    ''' print window (Tisk_Faktura) BtnNahled on the print form that db/ gives print group 3: the
+    ''' preview lists that invoice and not another one.
+    ''' </summary>
+    <Fact>
+    Public Sub VYDANE_DOKL_SEZNAM_PreviewOfAnInvoiceShowsThatInvoice()
+        Dim Faktury = {1, 2}.Select(Function(i) Doklad.Create(New Doklad.CreateOptions With {.DruhDokladu = Enums.Druhy.Faktura, .IDPartner = Partner, .IDPrijemce = Partner})).ToArray
+        For Each ID In Faktury
+            Polozka.CreateItemOtherCurrency(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, ID, -1, -1, -1, 1, "", 0, 100, 100, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+        Next
+        Dim Tiskopis As String = Nothing, Nahled As IEnumerable(Of Integer) = Nothing
+        Editor = Sub(f)
+                     Find(Of Ixleza.Controls.IStandardButton)(f, "btnPrint").PerformClick()
+                     Find(Of Ixleza.Controls.IStandardButton)(f, "BtnStorno").PerformClick()
+                 End Sub
+        Tisk = Sub(f)
+                   Tiskopis = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(f, "CboDokument").SelectedItem.DisplayText
+                   Find(Of Ixleza.Controls.IStandardButton)(f, "BtnNahled").PerformClick()
+                   Nahled = Nahledu()
+                   f.Close()
+               End Sub
+        MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
+        Using L = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
+            Dim Seznam = Find(Of IxleZa.Vydej.ctlDoklady)(L, "Vydej_Seznam_Doklady1")
+            Dim Grd = Find(Of Core.IxleZaGrid)(Seznam, "Grd")
+            Cekej(Function() Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = Faktury(0)))
+            Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = Faktury(0)).Selected = True
+            Ridit(Sub() VydejkaEditorTests.ClickTool(Seznam, "Edit"))
+        End Using
+        Assert.Equal("Faktura", Tiskopis)
+        Assert.Equal({Faktury(0)}, Nahled)
+        Assert.Empty(Zpravy)
     End Sub
 End Class

@@ -145,7 +145,8 @@ Public Class ZapoctyTests
 
     <Fact>
     Public Sub NovyZapocetPohledavkyAZavazku()
-        Dim Report = Insert("PRINT_Report", "INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies) VALUES (23, N'Zápočet', 0, 1)")
+        ' The offset's print form of db/ (print group 23).
+        Dim Report = CInt(Value("SELECT ID FROM PRINT_Report WHERE ID_Skupina=23"))
         Dim Seznam = Zapocty()
         Dim Grid = Find(Of UltraGrid)(Seznam, "DocumentGrid")
         ' Nový: the partner is picked in 046's list, and the offset opens in its window.
