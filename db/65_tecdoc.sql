@@ -99,7 +99,8 @@ CREATE TABLE SHOP_EnhancedInfo_SPZ (
     Search_CarManuID int NULL,
     Search_CarModelID int NULL,
     Search_CarEngineID int NULL,
-    Date datetime NULL
+    Date datetime NULL,
+    IDUserCreated int NULL
 )
 GO
 

@@ -28,7 +28,10 @@ ALTER TABLE DOKLADY ADD
     Adresa_PRJ_Ulice nvarchar(255) NULL,
     Adresa_PRJ_Mesto nvarchar(255) NULL,
     Adresa_PRJ_PSC nvarchar(20) NULL,
-    Uzamceno int NULL
+    Uzamceno int NULL,
+    Adresa_DOD_Stat nvarchar(100) NULL,
+    DOD_Banka_Nazev nvarchar(100) NULL,
+    DOD_Banka_Ucet nvarchar(50) NULL
 GO
 
 -- The amount of a payment as the imports compare it (ImportDoklady.CheckUhradaExist).

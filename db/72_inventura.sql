@@ -79,7 +79,8 @@ CREATE TABLE INVENTURA_MP (
     ID_Prijemka int NULL,
     Mnozstvi float NULL,
     Cena_MJ float NULL,
-    Cena_Celkem float NULL
+    Cena_Celkem float NULL,
+    Poznamka nvarchar(300) NULL
 )
 GO
 

@@ -16,6 +16,13 @@ CREATE TABLE GLOBAL_Tasks_Licences (
     ID_Licence int NULL,
     Cena_Celkem_PoSleve float NULL,
     Cena_Celkem_PoSleve_Cizi float NULL,
+    ID_Skupina int NULL,
+    ID_MJednotka int NULL,
+    Mnozstvi float NULL,
+    Poznamka nvarchar(100) NULL,
+    ValidFrom datetime NULL,
+    ValidTo datetime NULL,
+    InvoiceFrom datetime NULL,
     InvoiceTo datetime NULL
 )
 GO
@@ -33,7 +40,8 @@ GO
 ALTER TABLE SYSTEM_Kontakty_Osoby ADD
     Pohlavi int NULL,
     ID_Funkce int NULL,
-    ID_Oddeleni int NULL
+    ID_Oddeleni int NULL,
+    DatumNarozeni datetime NULL
 GO
 
 ALTER TABLE SYSTEM_Kontakty_Vystrahy ADD

@@ -102,6 +102,8 @@ GO
 CREATE TABLE MAJETEK_Pohyby_CIS_Druhy (
     ID int PRIMARY KEY,
     Nazev nvarchar(100) NULL,
+    Zkratka nvarchar(10) NULL,
+    PraceSCenou int NULL,
     SortIndex int NULL
 )
 GO

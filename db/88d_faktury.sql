@@ -11,7 +11,8 @@ ALTER TABLE DOKLADY ADD
     BonusPointsEnabled int NULL
 GO
 
--- Deposits deducted on an invoice: the deposit document (ID_Zaloha) and the amount taken.
+-- Deposits deducted on an invoice: the deposit document (ID_Zaloha), the amount taken and its
+-- accounts (the deposit panels read them unqualified beside DOKLADY; the items' are DOKLADY_Polozky's).
 CREATE TABLE DOKLADY_VAZBY_Zalohy (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Doklad int NULL,
@@ -22,7 +23,9 @@ CREATE TABLE DOKLADY_VAZBY_Zalohy (
     Datum datetime NULL,
     Poznamka nvarchar(50) NULL,
     ID_Mena int NULL,
-    ID_Mena_Cizi int NULL
+    ID_Mena_Cizi int NULL,
+    UCT_Ucet_MD nvarchar(50) NULL,
+    UCT_Ucet_DL nvarchar(50) NULL
 )
 GO
 

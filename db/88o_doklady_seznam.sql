@@ -56,13 +56,11 @@ LEFT JOIN a_Ciselnik MJ ON MJ.ID = P.ID_MJ_Zakladni
 GO
 
 -- The editor's VAT panel (Rozpis_DPH) and deposit panel (Zalohy): foreign-currency amounts, the
--- rate's name and rounding flag, and the deposit's accounts.
+-- rate's name and rounding flag (the deposit's accounts are DOKLADY_VAZBY_Zalohy's).
 ALTER TABLE DOKLADY ADD
     Castka_DPH_Cizi float NULL,
     Castka_Zaloha_Cizi float NULL,
-    Castka_Zaokrouhleni_Cizi float NULL,
-    UCT_Ucet_MD nvarchar(50) NULL,
-    UCT_Ucet_DL nvarchar(50) NULL
+    Castka_Zaokrouhleni_Cizi float NULL
 GO
 ALTER TABLE DOKLADY_DPH ADD Sazba_Nazev nvarchar(50) NULL, VATRound int NULL
 GO

@@ -20,6 +20,7 @@ CREATE TABLE DOKLADY_Prejimka (
     MJ_Poskozeno float NULL,
     Cena_Fakturace float NULL,
     Cena_Cenik float NULL,
+    Cena_Rozdil float NULL,
     Prevedeno_A int NULL,
     Prevedeno_B int NULL,
     Prevedeno_C int NULL,
@@ -29,6 +30,11 @@ CREATE TABLE DOKLADY_Prejimka (
 )
 GO
 
--- The errors list shows the supplier's own code and name of the item.
-ALTER TABLE DOKLADY_Polozky ADD Cizi_Kod nvarchar(100) NULL, Cizi_Nazev nvarchar(255) NULL
+-- The errors list shows the supplier's own code and name of the item; the item checks
+-- (frmValidacePolozek, ValidacePredkontace, frmPrirazeniPozic, frmAddDeliveryNoteItems) read its
+-- deposit, the quantity reserved for customers and its accounts; 008's stock breakdown
+-- (frmRozpisZustatkuSkladu) the quantity of a receipt item still free.
+ALTER TABLE DOKLADY_Polozky ADD Cizi_Kod nvarchar(100) NULL, Cizi_Nazev nvarchar(255) NULL, ID_Zaloha int NULL,
+    Mnozstvi_Zakaznici float NULL, Sklad_Mnozstvi_Volne float NULL, UCT_Ucet_MD nvarchar(50) NULL,
+    UCT_Ucet_DL nvarchar(50) NULL, UCT_Ucet_DPH_MD nvarchar(50) NULL, UCT_Ucet_DPH_DL nvarchar(50) NULL
 GO

@@ -24,10 +24,11 @@ ALTER TABLE SKLAD_Produkty ADD
     UCT_Predkontace int NULL,
     UCT_Predkontace_Ucet nvarchar(50) NULL,
     -- The group has replacements (ctlReplacing), its suppliers' own priority (ctlSublistProdukty)
-    -- and its manager (the card is locked for others).
+    -- and its manager (the card is locked for others) and a copy's original group (ctlCopies).
     Nahrady_Stav int NULL,
     IndividualniPriorita int NULL,
-    ID_Manager int NULL
+    ID_Manager int NULL,
+    IDOrigin int NULL
 GO
 -- The users' profiles for new groups (frmAddGroup_Fast): preset values and whether they are locked.
 CREATE TABLE SKLAD_Produkty_ProfilZalozeni (
