@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports Core.Login.Enums
 Imports Infragistics.Win.UltraWinGrid
@@ -6,14 +7,16 @@ Imports IxleZa.Prijem
 ''' <summary>
 ''' 009's received documents on the SQL Server stand-in, through PCLDoklady as MapClasses hands it
 ''' to Core: a received invoice made in frmAddDoklad on the dates it sets, saved in its editor,
-''' reopened and found in PRIJATE_DOKL_SEZNAM (a DUZP after the issue date refused); a supplier's
-''' delivery note edited and deleted from PRIJ_DOD_LIST.
+''' reopened and found in PRIJATE_DOKL_SEZNAM (a DUZP after the issue date refused), a goods item
+''' added to it and its acceptance protocol opened; a supplier's delivery note edited and deleted from
+''' PRIJ_DOD_LIST.
 ''' </summary>
 <Collection("Start")>
 Public Class PrijemPrijateDokladyTests
     Implements IDisposable
 
     Private ReadOnly IDDodavatel As Integer
+    Private IDSkupina As Integer = -1
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
@@ -27,7 +30,9 @@ Public Class PrijemPrijateDokladyTests
         For Each F In Application.OpenForms.Cast(Of Form).ToList()
             If TypeOf F Is FrmPrijateDoklady OrElse TypeOf F Is Seznam_PrijateDodaciListy Then F.Dispose()
         Next
+        Value("DELETE FROM DOKLADY_Prejimka WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID)", IDDodavatel)
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID) OR ID_DodaciList IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID)", IDDodavatel)
+        Value("DELETE FROM SKLAD_Produkty WHERE ID_Dodavatel=@ID OR ID=" & IDSkupina, IDDodavatel)
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", IDDodavatel)
         Value("DELETE FROM SYSTEM_KONTAKTY WHERE ID=@ID", IDDodavatel)
     End Sub
@@ -72,6 +77,61 @@ Public Class PrijemPrijateDokladyTests
             Dim R = Radek(Find(Of UltraGrid)(F, "Grd"), ID)
             Assert.Equal("FA-009-1", R.Cells("Cislo_Dokladu").Value.ToString)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub PRIJATE_DOKL_SEZNAM_GoodsItemAddedAndTheAcceptanceProtocolOpens()
+        IDSkupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'LOZ-6204') SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, ID_Dodavatel) VALUES (2, " & IDSkupina & ", N'LOZ-6204', @ID)", IDDodavatel)
+        Dim ID As Integer = -1
+        Dim Okna As New List(Of String)
+        Dim Protokol As UltraGrid = Nothing
+        Dialogy(Sub() ID = Core.NETCore.Doklady.Prijate.Doklad.GetNew.Add(Core.NETCore.Doklady.Vydane.Enums.TypyPrijatychFaktur.Fakura, IDDodavatel),
+                Sub(Dlg)
+                    Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboDruhDokladu").Value = 1
+                    Find(Of Ixleza.Controls.ITextEditor)(Dlg, "TxtCisloDokladu").Text = "FP-2026-0202"
+                    DirectCast(Dlg, Ixleza.Controls.NForm).ConfirmDialog()
+                End Sub,
+                Sub(Editor)
+                    Dim Taby = Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(Editor, "tbMain")
+                    Taby.SelectedTab = Taby.Tabs("Items")
+                    Application.DoEvents()
+                    Find(Of UltraGrid)(Find(Of AX_Prijem_Polozky)(Editor, "AX_Prijem_Polozky1"), "Grd").ContextMenuStrip.Items("mnPridat_1").PerformClick()
+                    ' Every window the protocol's tab shows (an error box) is noted and closed.
+                    Core.[Shared].ErrorHandler.IsUiEnabled = True
+                    Try
+                        Using Hlidac As New Timer With {.Interval = 100}
+                            AddHandler Hlidac.Tick, Sub()
+                                                        For Each Okno In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso x IsNot Editor).ToList()
+                                                            Okna.Add(String.Join(" ", Okno.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(Okno)))))
+                                                            Okno.DialogResult = DialogResult.OK
+                                                        Next
+                                                    End Sub
+                            Hlidac.Start()
+                            Taby.SelectedTab = Taby.Tabs("ItemCheck")
+                            Application.DoEvents()
+                        End Using
+                    Finally
+                        Core.[Shared].ErrorHandler.IsUiEnabled = False
+                    End Try
+                    Protokol = Find(Of UltraGrid)(Find(Of Prijem_Prejimka)(Editor, "Prijem_Prejimka1"), "Grd")
+                    Klik(Find(Of Control)(Editor, "BtnOK"))
+                End Sub,
+                Sub(Polozka)
+                    Assert.IsType(Of Polozka_Zbozi)(Polozka)
+                    Find(Of Core.ctlProductGroup)(Polozka, "CtlProductGroup1").IDSkupina = IDSkupina
+                    Find(Of Ixleza.Controls.INumericEditor)(Polozka, "nmeMnozstvi").Value = 5
+                    Dim Cena = Find(Of Ixleza.Controls.INumericEditor)(Polozka, "nm_Cena_MJ_Cizi")
+                    Cena.Value = 90
+                    ' The prices are worked out when the field is left.
+                    GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Cena, {EventArgs.Empty})
+                    Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Polozka, "cboMJednotky").SelectedIndex = 0
+                    Klik(Find(Of Control)(Polozka, "BtnOK"))
+                End Sub)
+        Assert.Empty(Okna)
+        Assert.NotNull(Protokol.DataSource)
+        Assert.Equal(5.0, CDbl(Value("SELECT Mnozstvi_Prijem FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID)))
+        Assert.Equal(450.0, CDbl(Value("SELECT Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID)))
     End Sub
 
     <Fact>
