@@ -102,27 +102,40 @@ ALTER TABLE UCTO_Predkontace ADD
     IDRadek_Vysledovka int NULL
 GO
 
--- VAT rates (clenenI DPH): name and percentage.
+-- VAT classifications (cleneni DPH): name and percentage, whether it serves inputs (Vstup 1) and
+-- outputs (Vystup 1), and the line of the VAT return for each (Add_PolozkaDPH offers these lines;
+-- sp_UCTO_DPH_Polozka files documents on them). Seeded: domestic supplies at the rates of
+-- GLOBAL_DPH_Sazby, outputs on lines 1 (standard) and 2 (reduced), inputs on 40 and 41.
 CREATE TABLE UCTO_DPH_CIS_Sazby (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Nazev nvarchar(100) NULL,
-    Sazba float NULL
+    Sazba float NULL,
+    Vstup int NULL,
+    Vystup int NULL,
+    Vstup_Radek int NULL,
+    Vystup_Radek int NULL
 )
 GO
--- A VAT entry's rate in per cent (Sazba) beside its classification (ID_Sazba).
+INSERT INTO UCTO_DPH_CIS_Sazby (Nazev, Sazba, Vstup, Vystup, Vstup_Radek, Vystup_Radek) VALUES
+    (N'Tuzemské plnění 21 %', 21, 1, 1, 40, 1), (N'Tuzemské plnění 12 %', 12, 1, 1, 41, 2)
+GO
+-- A VAT entry's rate in per cent (Sazba) beside its classification (ID_Sazba), and how it was
+-- entered (ID_Zadani 2: by hand in Add_PolozkaDPH).
 ALTER TABLE UCTO_DPH ADD
     Uzamceno int NULL,
     Kurz float NULL,
     ID_Mena int NULL,
     ID_Radek int NULL,
-    Sazba float NULL
+    Sazba float NULL,
+    ID_Zadani int NULL
 GO
 ALTER TABLE UCTO_DPH_Archiv ADD
     Uzamceno int NULL,
     Kurz float NULL,
     ID_Mena int NULL,
     ID_Radek int NULL,
-    Sazba float NULL
+    Sazba float NULL,
+    ID_Zadani int NULL
 GO
 -- Kinds of VAT entry and the VAT statements (tax return, summary report, tax documents).
 CREATE TABLE UCTO_DPH_CIS_TypyPolozek (

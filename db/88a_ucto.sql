@@ -384,26 +384,31 @@ $$;
 GO
 
 -- PostgreSQL
--- sp_UCTO_DPH_Polozka @IDPolozka (FrmTools, "Generování deníku DPH"): writes the VAT journal entry of
--- the line's document at the line's rate anew, the base and tax of all the document's lines at that
--- rate, dated on the taxable supply date (else the document's date); return line 1 for the standard
--- rate (the highest one), 2 for a reduced one. A locked entry (Uzamceno) stays as it is.
+-- sp_UCTO_DPH_Polozka @IDPolozka (FrmTools, "Generování deníku DPH"; Core's VATAccounting.PreuctovatDoklad
+-- for each rate of a document): writes the VAT journal entry of the line's document at the line's rate
+-- anew, the base and tax of all the document's lines at that rate, dated on the taxable supply date
+-- (else the document's date). Its classification is the first one of UCTO_DPH_CIS_Sazby at that rate
+-- for outputs (Vystup) of an issued document (ID_TypDokladu 2), for inputs (Vstup) of another, and its
+-- line of the return that classification's Vystup_Radek or Vstup_Radek (none without a classification).
+-- A locked entry (Uzamceno) at that rate stays as it is.
 create or replace function dbo.sp_ucto_dph_polozka(idpolozka integer) returns void
 language plpgsql as $$
-declare p record; idsazba integer;
+declare p record; c record;
 begin
-    select l.id_doklad, l.dphsazba into p from dbo.doklady_polozky l where l.id = idpolozka;
+    select l.id_doklad, l.dphsazba, x.id_typdokladu = 2 as vystup into p
+    from dbo.doklady_polozky l join dbo.doklady x on x.id = l.id_doklad where l.id = idpolozka;
     if p.id_doklad is null then return; end if;
-    select s.id into idsazba from dbo.ucto_dph_cis_sazby s where s.sazba = p.dphsazba order by s.id limit 1;
-    if exists (select 1 from dbo.ucto_dph where id_doklad = p.id_doklad and id_sazba is not distinct from idsazba and coalesce(uzamceno, 0) <> 0) then
+    select s.id, case when p.vystup then s.vystup_radek else s.vstup_radek end as radek into c
+    from dbo.ucto_dph_cis_sazby s
+    where s.sazba = p.dphsazba and case when p.vystup then s.vystup else s.vstup end = 1
+    order by s.id limit 1;
+    if exists (select 1 from dbo.ucto_dph where id_doklad = p.id_doklad and sazba is not distinct from p.dphsazba and coalesce(uzamceno, 0) <> 0) then
         return;
     end if;
-    delete from dbo.ucto_dph where id_doklad = p.id_doklad and id_sazba is not distinct from idsazba;
+    delete from dbo.ucto_dph where id_doklad = p.id_doklad and sazba is not distinct from p.dphsazba;
     insert into dbo.ucto_dph (datum, id_doklad, id_typ, id_sazba, sazba, zaklad, dan, id_radek)
-    select coalesce(x.datum_zdanplneni, x.datum), x.id, 1, idsazba, p.dphsazba,
-           sum(coalesce(l.cena_celkem_posleve, 0)), sum(coalesce(l.cena_celkem_dph, 0)),
-           case when coalesce(p.dphsazba, 0) = 0 then null
-                when p.dphsazba >= (select max(sazba) from dbo.ucto_dph_cis_sazby) then 1 else 2 end
+    select coalesce(x.datum_zdanplneni, x.datum), x.id, 1, c.id, p.dphsazba,
+           sum(coalesce(l.cena_celkem_posleve, 0)), sum(coalesce(l.cena_celkem_dph, 0)), c.radek
     from dbo.doklady x join dbo.doklady_polozky l on l.id_doklad = x.id and l.dphsazba is not distinct from p.dphsazba
     where x.id = p.id_doklad
     group by x.id, x.datum_zdanplneni, x.datum;

@@ -200,6 +200,75 @@ Public Class UctoTests
         End Try
     End Sub
 
+    ''' <summary>UCTO_NASTROJE from the main window: year Rok and month Mesic chosen, the boxes Volby checked, Start clicked.</summary>
+    Private Shared Sub Nastroje(Rok As Integer, Mesic As Integer, ParamArray Volby As String())
+        MainWindow.RunModule("UCTO_NASTROJE", True)
+        Using F = MainWindow.MdiChildren.OfType(Of frmNastroje).Last
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboRok").Value = Rok
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboMesic").Value = Mesic
+            For Each Volba In Volby
+                Find(Of Ixleza.Controls.IStandardCheckBox)(F, Volba).Checked = True
+            Next
+            Find(Of Ixleza.Controls.IStandardButton)(F, "BtnStart").PerformClick()
+            Application.DoEvents()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' An invoice of December 2026 (ID_TypDokladu 2 issued, 1 received) taxable on the 15th, in that
+    ''' accounting month, with a line of 2 pieces at 150 at each rate of Sazby, as the item dialogs write it.
+    ''' </summary>
+    Private Shared Function Faktura(Typ As Integer, Cislo As String, ParamArray Sazby As Integer()) As Integer
+        Dim ID = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Cislo_Dokladu, Datum, Datum_ZdanPlneni, UCT_Mesic, UCT_Rok) VALUES (" & Typ & ", 1, '" & Cislo & "', '20261214', '20261215', 12, 2026); SELECT SCOPE_IDENTITY()"))
+        For Each Sazba In Sazby
+            Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, Mnozstvi_Vydej, Cena_MJ, DPHSazba, Cena_Celkem_PoSleve, Cena_Celkem_DPH) VALUES (@ID, 2, 150, " & Sazba & ", 300, " & 3 * Sazba & ")", ID)
+        Next
+        Return ID
+    End Function
+
+    ''' <summary>The document's VAT entries at rate Sazba: line|base|tax|date, joined by ;.</summary>
+    Private Shared Function ZapisyDPH(Doklad As Integer, Sazba As Integer) As String
+        Dim Radky As New List(Of String)
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("SELECT convert(varchar(10), ID_Radek) + '|' + convert(varchar(20), Zaklad) + '|' + convert(varchar(20), Dan) + '|' + convert(varchar(10), Datum, 104) FROM UCTO_DPH WHERE ID_Doklad=@ID AND Sazba=" & Sazba, cn)
+            cm.Parameters.AddWithValue("@ID", Doklad)
+            Using r = cm.ExecuteReader()
+                While r.Read()
+                    Radky.Add(r.GetString(0))
+                End While
+            End Using
+        End Using
+        Return String.Join(";", Radky)
+    End Function
+
+    <Fact>
+    Public Sub UCTO_NASTROJE_RepostingAMonthsIssuedInvoiceFilesItsVatOnTheOutputLineOfTheReturn()
+        Dim Doklad = Faktura(2, "FA-DPH-53", 21)
+        Dim Vykaz As Integer = -1
+        Try
+            Nastroje(2026, 12, "chkVydaneDoklady", "chkDPHVydaneDoklady")
+            Assert.Equal("1|300.00|63.00|15.12.2026", ZapisyDPH(Doklad, 21))
+            Vykaz = SestavaDPH(1, 72, "UCTO_DPH_VYKAZ_DanovePriznani", Mesicni(Of Tisk_DPH_DanovePriznani)(2026, 12))
+            Assert.Equal("300.00|63.00", Value("SELECT convert(varchar(20), Zaklad) + '|' + convert(varchar(20), Dan) FROM UCTO_DPH_VYKAZ_DanovePriznani_Polozky WHERE ID_Vykaz=@ID AND ID_Radek=1", Vykaz))
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+            Value("DELETE FROM UCTO_DPH_VYKAZ_DanovePriznani_Polozky WHERE ID_Vykaz=@ID; DELETE FROM UCTO_DPH_VYKAZ_DanovePriznani WHERE ID=@ID", Vykaz)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UCTO_NASTROJE_RepostingAReceivedInvoiceFilesItsVatOnTheInputLineAndLeavesALockedEntry()
+        Dim Doklad = Faktura(1, "FP-DPH-53", 21, 12)
+        Try
+            Value("INSERT INTO UCTO_DPH (ID_Doklad, Datum, Sazba, Zaklad, Dan, ID_Radek, Uzamceno) VALUES (@ID, '20261201', 21, 100, 21, 40, 1)", Doklad)
+            Nastroje(2026, 12, "chkPrijateDoklady", "chkDPHPrijateDoklady")
+            Assert.Equal("41|300.00|36.00|15.12.2026", ZapisyDPH(Doklad, 12))
+            Assert.Equal("40|100.00|21.00|01.12.2026", ZapisyDPH(Doklad, 21))
+        Finally
+            Value("DELETE FROM UCTO_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub UCTO_NASTROJE_RepostingAPeriodsReceivedDocumentsRefreshesTheirEntries()
         Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, ID_TypDokladu, ID_DruhDokladu, UCT_Mesic, UCT_Rok) VALUES ('FP-UCTO-1', '20260305', 1, 1, 3, 2026); SELECT SCOPE_IDENTITY()"))
@@ -209,13 +278,7 @@ Public Class UctoTests
                   "(@ID, '20260301', '000-000-311901-000', '311000', '000-000-604901-000', '604000', 100, 100, N'Otevřený'), " &
                   "(@ID, '20260301', '000-000-311901-000', '311000', '000-000-604901-000', '604000', 100, 100, N'Uzamčený')", Doklad)
             Value("UPDATE UCTO_Denik SET Uzamceno=1 WHERE ID_Doklad=@ID AND Text=N'Uzamčený'", Doklad)
-            Using F = Open(New frmNastroje)
-                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboRok").Value = 2026
-                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboMesic").Value = 3
-                Find(Of Ixleza.Controls.IStandardCheckBox)(F, "chkPrijateDoklady").Checked = True
-                Find(Of Ixleza.Controls.IStandardButton)(F, "BtnStart").PerformClick()
-                Application.DoEvents()
-            End Using
+            Nastroje(2026, 3, "chkPrijateDoklady")
             Assert.Equal("311901|604901|05.03.2026", Value("SELECT UCT_MD_Raw + '|' + UCT_DL_Raw + '|' + convert(varchar(10), Datum, 104) FROM UCTO_Denik WHERE ID_Doklad=@ID AND Text=N'Otevřený'", Doklad))
             Assert.Equal("311000|01.03.2026", Value("SELECT UCT_MD_Raw + '|' + convert(varchar(10), Datum, 104) FROM UCTO_Denik WHERE ID_Doklad=@ID AND Text=N'Uzamčený'", Doklad))
         Finally
@@ -228,13 +291,7 @@ Public Class UctoTests
         Value("INSERT INTO GLOBAL_KurzyMen (ID_Mena, Datum, Kurz, Kurz_Mnozstvi) VALUES (2, '20260301', 25.1, 1), (2, '20260310', 25.3, 1), (2, '20260320', 25.5, 1)")
         Dim Zapis = CInt(Value("INSERT INTO UCTO_DPH (ID_Doklad, Datum, ID_Mena, Kurz) VALUES (-901, '20260312', 2, 1); SELECT SCOPE_IDENTITY()"))
         Try
-            Using F = Open(New frmNastroje)
-                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboRok").Value = 2026
-                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboMesic").Value = 3
-                Find(Of Ixleza.Controls.IStandardCheckBox)(F, "chkOpraitKurzyDPH").Checked = True
-                Find(Of Ixleza.Controls.IStandardButton)(F, "BtnStart").PerformClick()
-                Application.DoEvents()
-            End Using
+            Nastroje(2026, 3, "chkOpraitKurzyDPH")
             Assert.Equal(25.3, CDbl(Value("SELECT Kurz FROM UCTO_DPH WHERE ID=@ID", Zapis)))
         Finally
             Value("DELETE FROM UCTO_DPH WHERE ID=@ID; DELETE FROM GLOBAL_KurzyMen WHERE Datum IN ('20260301', '20260310', '20260320')", Zapis)
@@ -487,7 +544,7 @@ Public Class UctoTests
 
     ''' <summary>
     ''' Opens the VAT report Sestava (DPH_Sestavy: 1 tax return, 2 summary report, 3 tax documents) from
-    ''' DPH_PREHLED_PLNENI's print tool; Fill chooses September 2025 on its print dialog and previews it, with a
+    ''' DPH_PREHLED_PLNENI's print tool; Fill chooses the period on its print dialog and previews it, with a
     ''' report of print group Skupina in place. Returns the compiled report's ID in Tabulka.
     ''' </summary>
     Private Shared Function SestavaDPH(Of T As Form)(Sestava As Integer, Skupina As Integer, Tabulka As String, Fill As Action(Of T)) As Integer
@@ -518,18 +575,22 @@ Public Class UctoTests
         End Try
     End Function
 
+    ''' <summary>The print dialog of the tax return or the tax documents: month Mesic of Rok, previewed.</summary>
+    Private Shared Function Mesicni(Of T As Form)(Rok As Integer, Mesic As Integer) As Action(Of T)
+        Return Sub(Tisk)
+                   Find(Of Ixleza.Controls.IStandardOption)(Tisk, "OptMesic").Checked = True
+                   Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboRok_Mesic").Value = Rok
+                   Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboMesic").Value = Mesic
+                   Find(Of Ixleza.Controls.IStandardButton)(Tisk, "BtnNahled").PerformClick()
+               End Sub
+    End Function
+
     <Fact>
     Public Sub DPH_PREHLED_PLNENI_TheTaxReturnPrintedForAMonthSumsItsVatEntriesByLine()
         Dim Vykaz As Integer = -1
         Try
             Value("INSERT INTO UCTO_DPH (Datum, Zaklad, Dan, ID_Radek) VALUES ('20250910', 1000, 210, 1), ('20250920', 500, 105, 1), ('20250915', 200, 24, 2), ('20251001', 9000, 1890, 1)")
-            Vykaz = SestavaDPH(Of Tisk_DPH_DanovePriznani)(1, 72, "UCTO_DPH_VYKAZ_DanovePriznani",
-                                                          Sub(Tisk)
-                                                              Find(Of Ixleza.Controls.IStandardOption)(Tisk, "OptMesic").Checked = True
-                                                              Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboRok_Mesic").Value = 2025
-                                                              Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboMesic").Value = 9
-                                                              Find(Of Ixleza.Controls.IStandardButton)(Tisk, "BtnNahled").PerformClick()
-                                                          End Sub)
+            Vykaz = SestavaDPH(1, 72, "UCTO_DPH_VYKAZ_DanovePriznani", Mesicni(Of Tisk_DPH_DanovePriznani)(2025, 9))
             For Each Radek In {"1|1500.00|315.00", "2|200.00|24.00"}
                 Assert.Equal(Radek, Value("SELECT convert(varchar(10), ID_Radek) + '|' + convert(varchar(20), Zaklad) + '|' + convert(varchar(20), Dan) FROM UCTO_DPH_VYKAZ_DanovePriznani_Polozky WHERE ID_Vykaz=@ID AND ID_Radek=" & Radek.Split("|"c)(0), Vykaz))
             Next
@@ -572,13 +633,7 @@ Public Class UctoTests
         Dim Vykaz As Integer = -1
         Try
             Value("INSERT INTO UCTO_DPH (ID_Doklad, Datum, Zaklad, Dan, ID_Radek) VALUES (@ID, '20250910', 1000, 210, 1), (@ID, '20250910', 200, 24, 2)", Doklad)
-            Vykaz = SestavaDPH(Of Tisk_DPH_DanoveDoklady)(3, 73, "UCTO_DPH_VYKAZ_DanoveDoklady",
-                                                         Sub(Tisk)
-                                                             Find(Of Ixleza.Controls.IStandardOption)(Tisk, "OptMesic").Checked = True
-                                                             Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboRok_Mesic").Value = 2025
-                                                             Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Tisk, "CboMesic").Value = 9
-                                                             Find(Of Ixleza.Controls.IStandardButton)(Tisk, "BtnNahled").PerformClick()
-                                                         End Sub)
+            Vykaz = SestavaDPH(3, 73, "UCTO_DPH_VYKAZ_DanoveDoklady", Mesicni(Of Tisk_DPH_DanoveDoklady)(2025, 9))
             Assert.Equal("FV-DD-1|1200.00|234.00", Value("SELECT Cislo_Dokladu + '|' + convert(varchar(20), Zaklad) + '|' + convert(varchar(20), Dan) FROM UCTO_DPH_VYKAZ_DanoveDoklady_Polozky WHERE ID_Vykaz=" & Vykaz & " AND ID_Doklad=@ID", Doklad))
         Finally
             Value("DELETE FROM UCTO_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)

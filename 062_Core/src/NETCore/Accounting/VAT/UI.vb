@@ -71,7 +71,7 @@ Public Class UI
         End Using
     End Function
 
-    ''' <summary>Znovu rozclene DPH dokladu ID: zapisy deniku DPH dostanou dan podle sve sazby.</summary>
+    ''' <summary>Znovu rozclene DPH dokladu ID: denik DPH dokladu se zapise znovu z jeho polozek.</summary>
     Public Shared Sub CleneniDPH_Doklad(ByVal ID As Integer)
         VATAccounting.PreuctovatDoklad(ID)
     End Sub

@@ -1,19 +1,26 @@
 Namespace NETCore.Accounting.VAT
 ''' <summary>
-''' Denik DPH (UCTO_DPH): preuctovani dokladu (datum podle dokladu, dan podle sazby) a denni kurz
-''' zapisu v cizi mene za obdobi.
+''' Denik DPH (UCTO_DPH): preuctovani dokladu (zapisy podle jeho polozek, jak je pise
+''' sp_UCTO_DPH_Polozka) a denni kurz zapisu v cizi mene za obdobi.
 ''' </summary>
 Public Class VATAccounting
 
-    ''' <summary>Neuzamcene zapisy DPH dokladu dostanou datum dokladu a dan zaklad * sazba / 100.</summary>
+    ''' <summary>
+    ''' Zapise denik DPH dokladu znovu: za kazdou sazbu jeho polozek jeden zapis procedurou
+    ''' sp_UCTO_DPH_Polozka (zaklad a dan z polozek, datum zdanitelneho plneni, radek priznani podle
+    ''' cleneni DPH; uzamceny zapis sazby zustava).
+    ''' </summary>
     Public Shared Sub PreuctovatDoklad(ByVal ID As Integer)
+        For Each r As DataRow In Database.Tabulka("SELECT min(ID) AS ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID GROUP BY DPHSazba", "@ID", ID).Rows
+            Prikaz("EXEC sp_UCTO_DPH_Polozka @P0", r("ID"))
+        Next
+    End Sub
+
+    ''' <summary>Neuzamcene zapisy DPH s ID_Doklad=ID dostanou datum dokladu ID a dan zaklad * sazba / 100.</summary>
+    Public Shared Sub PreuctovatZalohuDPHDoklad(ByVal ID As Integer)
         Prikaz("UPDATE UCTO_DPH SET Datum=isnull((SELECT Datum FROM DOKLADY WHERE ID=@P0), UCTO_DPH.Datum), " &
                "Dan=round(Zaklad * isnull((SELECT Sazba FROM UCTO_DPH_CIS_Sazby S WHERE S.ID=UCTO_DPH.ID_Sazba), 0) / 100, 2) " &
                "WHERE ID_Doklad=@P0 AND isnull(Uzamceno,0)=0", ID)
-    End Sub
-
-    Public Shared Sub PreuctovatZalohuDPHDoklad(ByVal ID As Integer)
-        PreuctovatDoklad(ID)
     End Sub
 
     ''' <summary>Zapisy DPH za mesic dostanou kurz sve meny platny k datu zapisu (GLOBAL_KurzyMen).</summary>
