@@ -1,12 +1,55 @@
 -- One plain print form for each print group that the print windows and print dialogs offer
 -- (Core.Printing.UI.GetList_AvailableDocs, PrintDialog, PrintDialogModal), named as the document it
 -- prints. Its report (the report engine stand-in's own form, stubs/CrystalDecisions) reads the
--- table or view that the window's ID or selection formula names; an ID selects that table's row.
+-- table or view that the window's ID or selection formula names; an ID selects that table's row. A
+-- further table that the selection names follows as the report's next table, joined by its Link.
 
 -- What 034 Tisk_VykazPrace selects ({Print_VykazPrace.Mesic}, .ID_User, .Rok): the user's work
 -- sheet rows of the month.
 CREATE VIEW Print_VykazPrace AS
 SELECT *, ID_Zamestnanec AS ID_User FROM PRACOVNIVYKAZY_UkoloveListy
+GO
+
+-- 017's cash vouchers: the cash book of a user's till in a month (Tisk_Pokladna: .Rok, .Mesic and the
+-- till's user, v_UZIVATELE_Jmeno) and the summary vouchers of a day or month (Tisk_SouhrneDoklady:
+-- .Datum_ZeDne, .ID_Druh).
+CREATE VIEW print_UCTO_Pokladna_HromadnaLikvidace AS
+SELECT ID, ID_Druh, ID_Uzivatel, year(Datum) AS Rok, month(Datum) AS Mesic, Datum, Cislo, Ucel, Castka
+FROM DOKLADY_PrijmoveDoklady
+GO
+CREATE VIEW print_UCTO_Pokladna AS
+SELECT ID, ID_Druh, Datum AS Datum_ZeDne, Cislo, Ucel, Castka FROM DOKLADY_PrijmoveDoklady
+GO
+
+-- 009's acceptance protocol of a received invoice (Tisk_PrejimProtokol: .ID_Doklad, and the stock
+-- card of the line's product in the warehouse, SKLAD_Karty.ID_Sklad): its acceptance lines.
+CREATE VIEW Print_PrejimaciProtokol AS
+SELECT ID, ID_Doklad, ID_Produkt, MJ_Fakturace, MJ_Dodano, MJ_Rozdil, MJ_Poskozeno FROM DOKLADY_Prejimka
+GO
+
+-- 008's stock card of a product group (Tisk_SkladovaKarta_Top: .ID_Sklad, .ID_Produkt the group):
+-- the group's stock in a warehouse and the stock cards of its products (SKLAD_Produkty.ID_Parent).
+CREATE VIEW Print_SK_LEVEL_1_Header AS
+SELECT P.ID_Parent AS ID_Produkt, K.ID_Sklad, sum(K.MJ_FIFO) AS MJ_FIFO
+FROM SKLAD_Karty K JOIN SKLAD_Produkty P ON P.ID = K.ID_Produkt GROUP BY P.ID_Parent, K.ID_Sklad
+GO
+CREATE VIEW Print_SK_LEVEL_1_Items AS
+SELECT K.ID, P.ID_Parent AS ID_Produkt, K.ID_Sklad, P.ID AS ID_PodProdukt, P.Kod_Zbozi, K.MJ_FIFO
+FROM SKLAD_Karty K JOIN SKLAD_Produkty P ON P.ID = K.ID_Produkt
+GO
+
+-- 045's statement items of the firm's account in a period (Tisk_Vypisy: .CisloUctu, .Datum_Splatnost).
+CREATE VIEW Print_Bank_Vypisy_Polozky AS
+SELECT ID, ID_Vypis, CisloUctu, Datum_Splatnost, Castka, VarSymbol, CisloUctuProtistrany, NazevPlatce
+FROM BANKA_Vypisy_Polozky
+GO
+
+-- 021's internal document (Tisk_InterniDoklad: .ID) and its journal entries (_Polozky.ID_Doklad).
+CREATE VIEW v_UCTO_LikvidaceDokladu AS
+SELECT ID, Cislo_Dokladu, Datum, Castka, Poznamka FROM DOKLADY
+GO
+CREATE VIEW v_UCTO_LikvidaceDokladu_Polozky AS
+SELECT ID, ID_Doklad, Datum, UCT_MD, UCT_DL, UCT_MD_Castka AS Castka, Text FROM UCTO_Denik
 GO
 
 INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies, Report)
@@ -28,12 +71,10 @@ FROM (VALUES
     (700, N'Hromadná výdejka', 'DOKLADY_Prijemky'),
     (10552, N'Přehled výdejek', 'DOKLADY_Prijemky'),
     (701, N'Příjemka', 'DOKLADY_Prijemky'),
-    (12, N'Přejímací protokol', 'Print_PrejimaciProtokol'),
     (95, N'Přejímací protokol dodacích listů', 'DOKLADY'),
     (17, N'Protokol chyb', 'DOKLADY'),
     (600, N'Skladový převod', 'DOKLADY_Prevody'),
     (34, N'Výkaz práce', 'Print_VykazPrace'),
-    (28, N'Skladová karta skupiny', 'Print_SK_LEVEL_1_Header'),
     (702, N'Přehled hodnoty skladových zásob', 'SKLAD_Sestavy_Inventarizace'),
     -- labels and product cards (008, 009, 016, 022, 032, 035, 053)
     (18, N'Skladový štítek', 'SKLAD_Produkty'),
@@ -63,7 +104,6 @@ FROM (VALUES
     -- cash (017, 052)
     (20, N'Příjmový pokladní doklad', 'DOKLADY_PrijmoveDoklady'),
     (6, N'Výdajový pokladní doklad', 'DOKLADY_PrijmoveDoklady'),
-    (25, N'Pokladní kniha', 'print_UCTO_Pokladna_HromadnaLikvidace'),
     (55, N'Souhrnný příjmový doklad', 'print_UCTO_Pokladna'),
     (56, N'Souhrnný výdajový doklad', 'print_UCTO_Pokladna'),
     (57, N'Souhrnný příjmový doklad za měsíc', 'print_UCTO_Pokladna'),
@@ -85,7 +125,6 @@ FROM (VALUES
     (8, N'Zpětný list', 'VRACENKY'),
     (750, N'Soupis zpětných listů', 'VRACENKY_Soupisy'),
     -- accounting (028, 021, 039)
-    (50, N'Interní doklad', 'v_UCTO_LikvidaceDokladu'),
     (61, N'Výsledovka', 'UCTO_VYKAZ_Vysledovka'),
     (64, N'Inventarizace', 'UCTO_Inventarizace'),
     (71, N'Souhrnné hlášení', 'UCTO_DPH_VYKAZ_SouhrnneHlaseni'),
@@ -103,4 +142,16 @@ FROM (VALUES
     (49, N'Rozdíly inventury', 'INVENTURA'),
     (501, N'Návrh mezd', 'MZDY_Navrhy')
 ) AS T (Skupina, Nazev, Tabulka)
+GO
+
+-- Forms whose selection also names further tables: each joins by its Link, the printing user
+-- (v_UZIVATELE_Jmeno of the internal document) by none.
+INSERT INTO PRINT_Report (ID_Skupina, Nazev, SortIndex, Copies, Report)
+SELECT Skupina, Nazev, 0, 1, CAST(Report AS varbinary(max))
+FROM (VALUES
+    (12, N'Přejímací protokol', '<Report><Table Name="Print_PrejimaciProtokol" /><Table Name="SKLAD_Karty" Link="{SKLAD_Karty.ID_Produkt} = {Print_PrejimaciProtokol.ID_Produkt}" /></Report>'),
+    (25, N'Pokladní kniha', '<Report><Table Name="print_UCTO_Pokladna_HromadnaLikvidace" /><Table Name="v_UZIVATELE_Jmeno" Link="{v_UZIVATELE_Jmeno.ID} = {print_UCTO_Pokladna_HromadnaLikvidace.ID_Uzivatel}" /></Report>'),
+    (28, N'Skladová karta skupiny', '<Report><Table Name="Print_SK_LEVEL_1_Header" /><Table Name="Print_SK_LEVEL_1_Items" Link="{Print_SK_LEVEL_1_Items.ID_Produkt} = {Print_SK_LEVEL_1_Header.ID_Produkt} and {Print_SK_LEVEL_1_Items.ID_Sklad} = {Print_SK_LEVEL_1_Header.ID_Sklad}" /></Report>'),
+    (50, N'Interní doklad', '<Report><Table Name="v_UCTO_LikvidaceDokladu" /><Table Name="v_UCTO_LikvidaceDokladu_Polozky" Link="{v_UCTO_LikvidaceDokladu_Polozky.ID_Doklad} = {v_UCTO_LikvidaceDokladu.ID}" /><Table Name="v_UZIVATELE_Jmeno" /></Report>')
+) AS T (Skupina, Nazev, Report)
 GO

@@ -240,7 +240,7 @@ Public Class Tisk_SouhrneDoklady
 
     Private Sub BtnNahled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNahled.Click
         Try
-            Dim Filter As String = " year({print_UCTO_Pokladna.DAtum_ZeDne}) = 2005 and  month({print_UCTO_Pokladna.DAtum_ZeDne}) = 6 and  day({print_UCTO_Pokladna.DAtum_ZeDne}) = " & nm_Den.Value & " "
+            Dim Filter As String = " year({print_UCTO_Pokladna.DAtum_ZeDne}) = " & CboUCTRok.Value & " and  month({print_UCTO_Pokladna.DAtum_ZeDne}) = " & CboUCTMesic.SelectedItem.DataValue & " and  day({print_UCTO_Pokladna.DAtum_ZeDne}) = " & nm_Den.Value & " "
 
             ' Preview uses only the first template and passes the printer's display text, not its
             ' DataValue.

@@ -1,10 +1,14 @@
 ' Stand-in for the Crystal Reports engine (CrystalDecisions.CrystalReports.Engine). A report is a
 ' file of this stand-in's own form, not a Crystal .rpt:
-'   <Report Title="..."><Table Name="Print_Smernice" Database="optional" /><Text Name="Kod_Cizi">text</Text>
-'   <Parameter Name="PartnerID" /></Report>
-' Its rows are those of its first table, read with the table's logon through SqlClient and narrowed
-' by the record selection formula ({Table.Field} names and {?Parameter} values), or the rows given
-' to SetDataSource. Nothing is laid out: the viewer shows the rows as a plain table.
+'   <Report Title="..."><Table Name="Print_PrejimaciProtokol" Database="optional" />
+'   <Table Name="SKLAD_Karty" Link="{SKLAD_Karty.ID_Produkt} = {Print_PrejimaciProtokol.ID_Produkt}" />
+'   <Text Name="Kod_Cizi">text</Text><Parameter Name="PartnerID" /></Report>
+' Its rows are those of its first table, each further table joined by its Link (a formula; a table
+' without one joins every row), read with the first table's logon through SqlClient and narrowed by
+' the record selection formula, or the rows given to SetDataSource. Of Crystal's formula language
+' the stand-in reads {Table.Field}, {?Parameter}, "text", Date("text in the current culture"),
+' DateTime(y, m, d, h, mi, s), x in A to B, and/or, comparisons and year/month/day. Nothing is laid
+' out: the viewer shows the rows as a plain table.
 Imports System.Data.SqlClient
 Imports System.Text.RegularExpressions
 Imports System.Xml.Linq
@@ -39,6 +43,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
     Public Class Table
         Public Property Name As String
+        ''' <summary>How a further table joins the report's tables, in the formula language.</summary>
+        Public Property Link As String = ""
         Public ReadOnly Property LogOnInfo As New TableLogOnInfo
         ''' <summary>Takes the logon's server, database and account; an empty one keeps the table's own.</summary>
         Public Sub ApplyLogOnInfo(ByVal Info As TableLogOnInfo)
@@ -75,7 +81,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Me.FileName = FileName
             Title = CStr(x.Attribute("Title"))
             For Each t In x.Elements("Table")
-                Dim tb As New Table With {.Name = CStr(t.Attribute("Name"))}
+                Dim tb As New Table With {.Name = CStr(t.Attribute("Name")), .Link = If(CStr(t.Attribute("Link")), "")}
                 tb.LogOnInfo.ConnectionInfo.DatabaseName = If(CStr(t.Attribute("Database")), "")
                 Database.Tables.Add(tb)
             Next
@@ -101,7 +107,10 @@ Namespace CrystalDecisions.CrystalReports.Engine
             If t.LogOnInfo.ConnectionInfo.DatabaseName <> "" Then cs.InitialCatalog = t.LogOnInfo.ConnectionInfo.DatabaseName
             Using cn As New SqlConnection(cs.ConnectionString)
                 Dim cm As New SqlCommand("SELECT * FROM " & t.Name, cn)
-                Dim Where = Formula(cm)
+                For Each j In Database.Tables.Skip(1)
+                    cm.CommandText &= If(j.Link = "", " CROSS JOIN " & j.Name, " JOIN " & j.Name & " ON " & Formula(j.Link, cm))
+                Next
+                Dim Where = Formula(RecordSelectionFormula, cm)
                 If Where <> "" Then cm.CommandText &= " WHERE " & Where
                 cn.Open()
                 Using da As New SqlDataAdapter(cm)
@@ -111,14 +120,28 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Return Result
         End Function
 
-        ''' <summary>The selection formula as SQL: {T.F} a column, {?P} a parameter of the command.</summary>
-        Private Function Formula(ByVal cm As SqlCommand) As String
-            Dim s = Regex.Replace(RecordSelectionFormula & "", "\{\?([^}]+)\}", Function(m)
-                                                                                   Dim p = ParameterFields.Find(Function(x) x.Name = m.Groups(1).Value)
-                                                                                   Dim n = "@p" & cm.Parameters.Count
-                                                                                   cm.Parameters.AddWithValue(n, If(p IsNot Nothing AndAlso p.CurrentValues.Count > 0, p.CurrentValues(0), DBNull.Value))
-                                                                                   Return n
-                                                                               End Function)
+        ''' <summary>
+        ''' A formula as SQL: {T.F} a column; {?P}, "text", Date("text") and DateTime(y, m, d, h, mi, s)
+        ''' parameters of the command; x in A to B x BETWEEN A AND B.
+        ''' </summary>
+        Private Function Formula(ByVal Text As String, ByVal cm As SqlCommand) As String
+            Dim s = Regex.Replace(Text & "", "\{\?([^}]+)\}|\bDate\(""([^""]*)""\)|\bDateTime\(([\d\s,]+)\)|""([^""]*)""",
+                Function(m)
+                    Dim v As Object = m.Groups(4).Value
+                    If m.Groups(1).Success Then
+                        Dim p = ParameterFields.Find(Function(x) x.Name = m.Groups(1).Value)
+                        v = If(p IsNot Nothing AndAlso p.CurrentValues.Count > 0, p.CurrentValues(0), DBNull.Value)
+                    ElseIf m.Groups(2).Success Then
+                        v = Date.Parse(m.Groups(2).Value).Date
+                    ElseIf m.Groups(3).Success Then
+                        Dim d = m.Groups(3).Value.Split(","c).Select(Function(x) CInt(x)).ToArray
+                        v = New Date(d(0), d(1), d(2), d(3), d(4), d(5))
+                    End If
+                    Dim n = "@p" & cm.Parameters.Count
+                    cm.Parameters.AddWithValue(n, v)
+                    Return n
+                End Function)
+            s = Regex.Replace(s, "\s+in\s+(\S+)\s+to\s+", " BETWEEN $1 AND ", RegexOptions.IgnoreCase)
             Return Regex.Replace(s, "\{([^}]+)\}", "$1")
         End Function
 
