@@ -7,7 +7,8 @@ Imports Infragistics.Win.UltraWinGrid
 ''' liability) and an issued invoice (a receivable) of yesterday; the liability and receivable lists
 ''' (ZAVAZKY_SEZNAM, ZAVAZKY_SEZNAM_PLATIT, POHLEDAVKY_SEZNAM on Zavazky; the accounting ones on
 ''' frmDRListAccounting), a payment order listed (BANK_PRIKAZY) and exported in the CitiBank
-''' format that 045 writes itself, and a statement file imported.
+''' format that 045 writes itself, a statement file imported, and a statement's print preview on
+''' db/'s print form (BANK_VYPIS).
 ''' </summary>
 <Collection("Start")>
 Public Class BankaTests
@@ -327,6 +328,32 @@ Public Class BankaTests
             Threading.Thread.CurrentThread.CurrentCulture = Kultura
             IO.File.Delete(Soubor)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' BANK_VYPIS, Tisk and in the print window (Tisk_Vypisy, the firm's account and this month)
+    ''' BtnNahled on the print form that db/ gives print group 30: the preview lists the account's
+    ''' statement item of the period, not last month's nor another account's.
+    ''' </summary>
+    <Fact>
+    Public Sub BANK_VYPIS_PreviewListsTheAccountsItemsOfThePeriod()
+        Value("UPDATE GLOBAL_BankovniUcty SET CisloUctu_System=N'2501234567' WHERE ID=" & Ucet)
+        Dim Vypis = Insert("BANKA_Vypisy", "INSERT INTO BANKA_Vypisy (CisloUctu) VALUES (N'2501234567')")
+        Dim Polozka = Function(Cislo As String, Datum As Date) Insert("BANKA_Vypisy_Polozky", "INSERT INTO BANKA_Vypisy_Polozky (ID_Vypis, CisloUctu, Datum_Splatnost, Castka) VALUES (" & Vypis & ", N'" & Cislo & "', '" & Datum.ToString("yyyyMMdd") & "', 100)")
+        Dim Tistena = Polozka("2501234567", Date.Today)
+        Polozka("2501234567", Date.Today.AddDays(1 - Date.Today.Day).AddDays(-1))
+        Polozka("2509999999", Date.Today)
+        Dim Nahled As List(Of Integer) = Nothing
+        MainWindow.RunModule("BANK_VYPIS")
+        Using F = Application.OpenForms.OfType(Of IxleZa.Banka.FrmSeznamVypisu).Last
+            Modal(Of IxleZa.Banka.Tisk_Vypisy)(Sub() VydejkaEditorTests.ClickTool(Find(Of IxleZa.Banka.Synaptic_Banka_Vypisy)(F, "Synaptic_Banka_Vypisy1"), "Tisk"),
+                                               Sub(d)
+                                                   Find(Of Ixleza.Controls.IStandardButton)(d, "BtnNahled").PerformClick()
+                                                   Nahled = VydejDokladyTests.Nahledu()
+                                                   d.Close()
+                                               End Sub)
+        End Using
+        Assert.Equal({Tistena}, Nahled)
     End Sub
 
     ''' <summary>
