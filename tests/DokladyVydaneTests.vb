@@ -68,7 +68,7 @@ Public Class DokladyVydaneTests
     End Function
 
     ''' <summary>Searches the list for Cislo (the caption's search box) and selects the one row it finds.</summary>
-    Private Shared Function Najit(F As Form, Cislo As String) As UltraGridRow
+    Friend Shared Function Najit(F As Form, Cislo As String) As UltraGridRow
         Dim Caption = Find(Of Core.IxlezaCaption)(F, "IxlezaCaption1")
         Find(Of Control)(Caption, "TxtSearch").Text = Cislo
         Klik(Find(Of Control)(Caption, "BtnSearch"))

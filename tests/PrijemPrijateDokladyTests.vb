@@ -5,7 +5,8 @@ Imports IxleZa.Prijem
 
 ''' <summary>
 ''' 009's received documents on the SQL Server stand-in, through PCLDoklady as MapClasses hands it
-''' to Core: a received invoice made in frmAddDoklad on the dates it sets, saved in its editor,
+''' to Core: a received invoice made in frmAddDoklad on the dates it sets, an item typed in its
+''' dialog (the editor's amounts then show its base and VAT), saved in its editor,
 ''' reopened and found in PRIJATE_DOKL_SEZNAM (a DUZP after the issue date refused); a supplier's
 ''' delivery note edited and deleted from PRIJ_DOD_LIST.
 ''' </summary>
@@ -44,6 +45,7 @@ Public Class PrijemPrijateDokladyTests
     <Fact>
     Public Sub PRIJATE_DOKL_SEZNAM_InvoiceMadeSavedReopenedAndListed()
         Dim ID As Integer = -1
+        Dim Castky As String = Nothing
         Dim Texty = Dialogy(Sub() ID = Core.NETCore.Doklady.Prijate.Doklad.GetNew.Add(Core.NETCore.Doklady.Vydane.Enums.TypyPrijatychFaktur.Fakura, IDDodavatel),
                             Sub(Dlg)
                                 Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboDruhDokladu").Value = 1
@@ -53,9 +55,24 @@ Public Class PrijemPrijateDokladyTests
                             End Sub,
                             Sub(Editor)
                                 Find(Of Ixleza.Controls.ITextEditor)(Editor, "TxtPoznamka").Text = "Faktura za díly"
+                                Dim Taby = Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(Editor, "tbMain")
+                                Taby.SelectedTab = Taby.Tabs("Items")
+                                Find(Of UltraGrid)(Find(Of AX_Prijem_Polozky)(Editor, "AX_Prijem_Polozky1"), "Grd").ContextMenuStrip.Items("mnPridat_7").PerformClick()
+                                Castky = String.Join(" ", {"nm_BezDPH", "nm_DPH", "nm_sDPH", "nm_Celkem"}.Select(Function(n) Trim(Find(Of Control)(Editor, n).Text)))
                                 Klik(Find(Of Control)(Editor, "BtnOK"))
+                            End Sub,
+                            Sub(Polozka)
+                                ' An item of 2 x 150 at 21 %, typed in its dialog; leaving the price works it out.
+                                Find(Of Control)(Polozka, "CboSluzba").Text = "Ložiska"
+                                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Polozka, "cboSazbaDPH").Value = 1
+                                Find(Of Ixleza.Controls.INumericEditor)(Polozka, "nmeMnozstvi").Value = 2
+                                Dim Cena = Find(Of Ixleza.Controls.INumericEditor)(Polozka, "nm_Cena_MJ_Cizi")
+                                Cena.Value = 150
+                                GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Cena, {EventArgs.Empty})
+                                Klik(Find(Of Control)(Polozka, "BtnOK"))
                             End Sub)
         Assert.True(ID > 0, String.Join(" | ", Texty))
+        Assert.Equal("300,00 63,00 363,00 363,00", Castky)
         Assert.Equal("FA-009-1", Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", ID).ToString)
         Assert.Equal("Faktura za díly", Value("SELECT Poznamka FROM DOKLADY WHERE ID=@ID", ID).ToString)
         Dim Znovu As String = Nothing

@@ -8,7 +8,8 @@ Imports Core.NETCore.Doklady.Vydane
 ''' (Doklad.SetNew): the document-kind dialog frmAddDoklad, the advance-invoice and
 ''' receipt editors with an item added through their item list (ctlPolozkyDokladu), saved on OK and
 ''' reopened through Doklad.GetNew.Open; the receipt printed and paid in Tisk_Paragon; Storno's refusals;
-''' an invoice made from VYDANE_DOKL_SEZNAM's list with a goods item typed by its group's code.
+''' invoices made from VYDANE_DOKL_SEZNAM's list: a goods item typed by its group's code, the amounts
+''' and VAT breakdown that the editor's panel shows.
 ''' </summary>
 <Collection("Start")>
 Public Class VydejDokladyTests
@@ -25,6 +26,8 @@ Public Class VydejDokladyTests
     Private Tisk As Action(Of Form)
     ''' <summary>The product code that the goods item's dialog types.</summary>
     Private Kod As String
+    ''' <summary>The VAT rate (GLOBAL_DPH_Sazby.ID) that the text item's dialog picks.</summary>
+    Private Sazba As Integer = 1
     Private ReadOnly Predtim As IxlezaInterface_Doklady = Doklad.GetNew
 
     Public Sub New(Fixture As StartFixture)
@@ -85,7 +88,7 @@ Public Class VydejDokladyTests
         ElseIf TypeOf f Is IxleZa.Vydej.Add_Polozka_text Then
             Find(Of Control)(f, "TxtPolozka").Text = "Servis"
             Dim Ceny = Find(Of IxleZa.Vydej.ctlCeny)(f, "CtlCeny1")
-            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboSazbaDPH").Value = 1
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboSazbaDPH").Value = Sazba
             Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Ceny, "cboMJednotky").Value = 3
             Ceny.Mnozstvi = 2
             Ceny.CenaMO = 150
@@ -207,7 +210,7 @@ Public Class VydejDokladyTests
             Assert.Equal("Hotově na prodejně", CStr(Value("SELECT Poznamka FROM DOKLADY WHERE ID=@ID", ID)))
             Assert.Equal(CStr(ID), CStr(Value("SELECT ReportQry FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID", IDReport)))
             Assert.Equal(1, CInt(Value("SELECT Printed FROM DOKLADY WHERE ID=@ID", ID)))
-            Assert.Equal(300.0, CDbl(Value("SELECT Castka FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad=@ID", ID)))
+            Assert.Equal(363.0, CDbl(Value("SELECT Castka FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad=@ID", ID)))
             Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(ID).Uhrada)
             Assert.Empty(Zpravy)
         Finally
@@ -263,6 +266,15 @@ Public Class VydejDokladyTests
         Assert.Equal({GetType(IxleZa.Vydej.Doklad_Storno)}, Dialogy)
     End Sub
 
+    ''' <summary>VYDANE_DOKL_SEZNAM opened from the main window, an invoice added through its Add; returns the list.</summary>
+    Private Function FakturaZeSeznamu() As Form
+        Volba = "Opt_Type_1"
+        MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
+        Dim L = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
+        Ridit(Sub() VydejkaEditorTests.ClickTool(Find(Of IxleZa.Vydej.ctlDoklady)(L, "Vydej_Seznam_Doklady1"), "Add"))
+        Return L
+    End Function
+
     ''' <summary>
     ''' VYDANE_DOKL_SEZNAM's Add, the customer searched in frmAddDoklad, OK; in the invoice's item list
     ''' AddZbozi, the product group's code typed (Add_Polozka_Zbozi, Core ctlProductGroup): the item is
@@ -285,15 +297,50 @@ Public Class VydejDokladyTests
                          Polozka = Value("SELECT ID_Produkt FROM DOKLADY_Polozky WHERE ID_Typ=1 AND Mnozstvi_Vydej=2 AND Cena_MJ_PoSleve=150 AND ID_Doklad=(SELECT max(ID) FROM DOKLADY WHERE ID_Kontakt=@ID)", Partner)
                          Find(Of Button)(f, "BtnStorno").PerformClick()
                      End Sub
-            Volba = "Opt_Type_1"
-            MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
-            Using L = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
-                Ridit(Sub() VydejkaEditorTests.ClickTool(Find(Of IxleZa.Vydej.ctlDoklady)(L, "Vydej_Seznam_Doklady1"), "Add"))
-            End Using
+            FakturaZeSeznamu().Dispose()
             Assert.Equal(Skladem, CInt(Polozka))
             Assert.Empty(Zpravy)
         Finally
             Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt IN " & Produkty & "; DELETE FROM SKLAD_Produkty WHERE ID IN " & Produkty & " OR ID=@ID", Skupina)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' An invoice made from VYDANE_DOKL_SEZNAM's list: its amounts panel (Rozpis_DPH) after each step,
+    ''' a goods item of 2 x 150 at 21 % (300 without VAT, 363 with it and to pay, one VAT row), a service
+    ''' of 2 x 150 at 12 % (a second VAT row), rounding to tens (699 to pay 700, the difference shown);
+    ''' saved, the list shows it not paid.
+    ''' </summary>
+    <Fact>
+    Public Sub VYDANE_DOKL_SEZNAM_Add_ShowsTheAmountsAndVATOfItsItems()
+        Kod = "T052G-DPH"
+        Sazba = 2
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (2, N'T052G-DPH') SELECT SCOPE_IDENTITY()"))
+        Dim Panel As New List(Of String)
+        Try
+            Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, 10, 40)", Produkt)
+            Editor = Sub(f)
+                         Dim Polozky = Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(f, "Synaptic_Vydej_Polozky1")
+                         Dim Rozpis = Find(Of IxleZa.Vydej.Rozpis_DPH)(f, "Rozpis_DPH1")
+                         Dim Ukaz = Sub() Panel.Add(String.Join(" ", {"nm_Castka_Zaklad", "nm_Castka_sDPH", "nm_Castka_Zaokrouhleni", "nm_Castka_kUhrade"}.Select(Function(n) Trim(Find(Of Control)(Rozpis, n).Text))) &
+                                        String.Concat(Find(Of Core.IxleZaGrid)(Rozpis, "Grd").Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Select(Function(r) " | " & String.Join(" ", {"Sazba", "Zaklad", "Dan", "sDani"}.Select(Function(c) CDbl(r.Cells(c).Value))))))
+                         VydejkaEditorTests.ClickTool(Polozky, "AddZbozi")
+                         Ukaz()
+                         Polozky.Add(Enums.TypPolozky.Text)
+                         Ukaz()
+                         Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Rozpis, "CboZaokrouhlit").Value = 4
+                         Ukaz()
+                         Find(Of Button)(f, "BtnOK").PerformClick()
+                     End Sub
+            Using L = FakturaZeSeznamu()
+                Dim R = DokladyVydaneTests.Najit(L, CStr(Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", Novy())))
+                Assert.Equal({"700", "Ne"}, {CStr(CDbl(R.Cells("Castka").Value)), CStr(R.Cells("Uhrazeno").Value)})
+            End Using
+            Assert.Equal({"300,00 363,00 0,00 363,00 | 21 300 63 363", "600,00 699,00 0,00 699,00 | 12 300 36 336 | 21 300 63 363",
+                          "600,00 699,00 1,00 700,00 | 12 300 36 336 | 21 300 63 363"}, Panel)
+            Assert.Single(Zpravy)
+        Finally
+            Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt=@ID; DELETE FROM SKLAD_Produkty WHERE ID=@ID", Produkt)
         End Try
     End Sub
 End Class

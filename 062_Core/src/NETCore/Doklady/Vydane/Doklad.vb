@@ -115,11 +115,34 @@ Public Class Doklad
         Return Enums.TypCeny.S_Dani
     End Function
 
-    ''' <summary>Prepocte castku dokladu ze soucu jeho polozek.</summary>
+    ''' <summary>
+    ''' Prepocte doklad z jeho polozek, jak ho ctou jeho obrazovky: zaklad, DPH a celkem s DPH (i v cizi
+    ''' mene), castku k uhrade (celkem s DPH bez odectenych zaloh) zaokrouhlenou dle dokladu s rozdilem v
+    ''' Castka_Zaokrouhleni a rozpis DPH (DOKLADY_DPH) po sazbach polozek.
+    ''' </summary>
     Public Shared Sub PrepocetDokladu(ByVal ID As Integer)
-        Database.Execute("UPDATE DOKLADY SET Castka_Celkem = (SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID), " &
-                         "Castka = (SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID) WHERE ID=@ID", "@ID", ID)
+        Database.Execute("UPDATE DOKLADY SET Castka_Zaklad=s.Z, Castka_DPH=s.D, Castka_Celkem=s.Z+s.D, Castka_Zaklad_Cizi=s.ZC, Castka_DPH_Cizi=s.DC, Castka_Celkem_Cizi=s.ZC+s.DC " &
+                         "FROM DOKLADY, (SELECT isnull(sum(Cena_Celkem_PoSleve),0) AS Z, isnull(sum(Cena_Celkem_DPH),0) AS D, isnull(sum(Cena_Celkem_PoSleve_Cizi),0) AS ZC, isnull(sum(Cena_Celkem_DPH_Cizi),0) AS DC " &
+                         "FROM DOKLADY_Polozky WHERE ID_Doklad=@ID) s WHERE DOKLADY.ID=@ID; DELETE FROM DOKLADY_DPH WHERE ID_Doklad=@ID; " &
+                         "INSERT INTO DOKLADY_DPH (ID_Doklad, Sazba, Sazba_Nazev, Zaklad, Dan, sDani, IsRounding) SELECT @ID, isnull(DPHSazba,0), convert(nvarchar(20), isnull(DPHSazba,0)) + ' %', " &
+                         "sum(isnull(Cena_Celkem_PoSleve,0)), sum(isnull(Cena_Celkem_DPH,0)), sum(isnull(Cena_Celkem_PoSleve,0) + isnull(Cena_Celkem_DPH,0)), 0 FROM DOKLADY_Polozky WHERE ID_Doklad=@ID GROUP BY isnull(DPHSazba,0)", "@ID", ID)
+        For Each d As DataRow In Database.Tabulka("SELECT Castka_Celkem - isnull(Castka_Zaloha,0) AS K, Castka_Celkem_Cizi - isnull(Castka_Zaloha_Cizi,0) AS KC, isnull(Zaokrouhleni_Styl,0) AS Styl, isnull(Zaokrouhleni_Typ,0) AS Typ FROM DOKLADY WHERE ID=@ID", "@ID", ID).Rows
+            Dim K As Double = Zaokrouhlit(CDbl(d("K")), d), KC As Double = Zaokrouhlit(CDbl(d("KC")), d)
+            Database.Execute("UPDATE DOKLADY SET Castka=@K, Castka_Zaokrouhleni=@Z, Castka_Cizi=@KC, Castka_Zaokrouhleni_Cizi=@ZC WHERE ID=@ID", "@K", K, "@Z", K - CDbl(d("K")), "@KC", KC, "@ZC", KC - CDbl(d("KC")), "@ID", ID)
+        Next
     End Sub
+
+    ''' <summary>
+    ''' Castka zaokrouhlena, jak rika doklad d (hodnoty 052 Rozpis_DPH): Styl -1000 na tisiciny, -100 na setiny,
+    ''' 1 na desetiny, 3 na jednotky, 4 na desitky, 5 na stovky, 6 na tisice, jiny nezaokrouhluje; Typ 1
+    ''' nahoru, 2 dolu, jiny matematicky.
+    ''' </summary>
+    Private Shared Function Zaokrouhlit(ByVal Castka As Double, ByVal d As DataRow) As Double
+        Dim Rad As Integer = Array.IndexOf(New Integer() {6, 5, 4, 3, 1, -100, -1000}, CInt(d("Styl")))
+        If Rad < 0 Then Return Castka
+        Dim Typ As Utils.Enums.RoundType = If(CInt(d("Typ")) = 1, Utils.Enums.RoundType.Nahoru, If(CInt(d("Typ")) = 2, Utils.Enums.RoundType.Dolu, Utils.Enums.RoundType.Matematicky))
+        Return Utils.UtilsNumeric.Round(Castka, CType(Utils.Enums.RoundStyle.Tisice + Rad, Utils.Enums.RoundStyle), Typ).Cislo_Zaokrouhlene
+    End Function
 
     ''' <summary>
     ''' Polozky dokladu, ktere jeste nejsou na skladovem dokladu, zapise na novou vydejku skladu
