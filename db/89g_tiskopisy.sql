@@ -79,6 +79,7 @@ FROM (VALUES
     -- labels and product cards (008, 009, 016, 022, 032, 035, 053)
     (18, N'Skladový štítek', 'SKLAD_Produkty'),
     (202, N'Štítek příjmu', 'SKLAD_Produkty'),
+    (26, N'Skladová karta', 'SKLAD_Karty'),
     (203, N'Štítek na zboží', 'SKLAD_Karty'),
     (704, N'Štítek na polici', 'SKLAD_Karty'),
     (503, N'Poziční štítek', 'SKLAD_CIS_Pozice'),

@@ -91,7 +91,8 @@ Public Class SkladKartyTests
 
     ''' <summary>
     ''' SKLAD_PODKARTY's Edit opens the stock card (through PCLKarty, as MapClasses hands it to Core):
-    ''' its code, stock, what is free and, on its movements tab, the item a dispatch issued from it.
+    ''' its code, stock, what is free and, on its movements tab, the item a dispatch issued from it;
+    ''' its print (Tisk_SkladovaKarta) previews that card on db/'s stock-card form.
     ''' </summary>
     <Fact>
     Public Sub SkladPodkarty_OpensStockCardWithMovements()
@@ -113,6 +114,8 @@ Public Class SkladKartyTests
             Dim Pohyb = Pohyby.Rows.Cast(Of UltraGridRow).Single
             Assert.Equal(1.0, CDbl(Pohyb.Cells("Mnozstvi_Vydej").Value))
             Assert.Equal(CStr(Value("SELECT Cislo FROM DOKLADY_Prijemky WHERE ID_Objednavka=@ID", Objednavka)), CStr(Pohyb.Cells("Cislo").Value))
+            Find(Of Ixleza.Controls.IStandardButton)(K, "BtnPrint").PerformClick()
+            Assert.Equal({Karta}, VydejDokladyTests.Nahledu())
         End Using
     End Sub
 

@@ -5,7 +5,7 @@
 Public Class Tisk_SkladovaKarta
     Inherits System.Windows.Forms.Form
 
-    Public Const PrintGroup = 27
+    Public Const PrintGroup = 26
 
     Private iIDKarta As Integer = -1
 
