@@ -23,8 +23,7 @@ Partial Public Module Print
     ''' </summary>
     Public Function GetReportTotalPageCount(ByVal DocID As Integer, ByVal Qry As String, Optional ByVal Qry2 As String = "") As Integer
         Using Report = IO.GetReport(DocID)
-            Dim Tabulka As String = Report.Database.Tables.Select(Function(t) t.Name).FirstOrDefault
-            If Tabulka IsNot Nothing AndAlso Val(Qry) > 0 Then Report.RecordSelectionFormula = "{" & Tabulka & ".ID}=" & CInt(Val(Qry))
+            If Report.Database.Tables.Count > 0 AndAlso Val(Qry) > 0 Then Report.RecordSelectionFormula = VyberID(Report, CInt(Val(Qry)))
             Dim Radky As Integer = Report.GetData.Rows.Count
             Return Math.Max(1, CInt(Math.Ceiling(Radky / RadkuNaStranu)))
         End Using

@@ -31,6 +31,11 @@ Public Module Print
         Return Print(DocID, DocName, Qry, Qry2, Qry3, Qry4, Qry5, "", Printer, Copies)
     End Function
 
+    ''' <summary>Vzorec vyberu zaznamu s ID v prvni tabulce sestavy Report.</summary>
+    Friend Function VyberID(ByVal Report As CrystalDecisions.CrystalReports.Engine.ReportDocument, ByVal ID As Integer) As String
+        Return "{" & Report.Database.Tables.Select(Function(t) t.Name).FirstOrDefault & ".ID}=" & ID
+    End Function
+
     ''' <summary>
     ''' Nahled tiskopisu DocID s vyberem Qry v okne prohlizece. Hole ID vybere zaznam s timto ID
     ''' prvni tabulky sestavy (jako CreatePDF); vzorec vyberu zaznamu se pouzije, jak je.
@@ -38,8 +43,7 @@ Public Module Print
     Public Sub NahledTisk(ByVal DocID As Integer, ByVal Qry As String, Optional ByVal Qry2 As String = "", Optional ByVal Qry3 As String = "", Optional ByVal Qry4 As String = "", Optional ByVal Qry5 As String = "", Optional ByVal Printer As String = "", Optional ByVal Type As QryType = QryType.Report, Optional ByVal DocName As String = "")
         Dim Report = IO.GetReport(DocID)
         Dim ID As Integer
-        If Integer.TryParse(Trim(Qry & ""), ID) Then Qry = "{" & Report.Database.Tables.Select(Function(t) t.Name).FirstOrDefault & ".ID}=" & ID
-        Report.RecordSelectionFormula = Qry
+        Report.RecordSelectionFormula = If(Integer.TryParse(Trim(Qry & ""), ID), VyberID(Report, ID), Qry)
         Dim Viewer As New CrystalDecisions.Windows.Forms.CrystalReportViewer With {.Dock = DockStyle.Fill}
         Dim F As New Form With {.Text = DocName, .Width = 800, .Height = 600}
         F.Controls.Add(Viewer)
@@ -134,8 +138,7 @@ Public Module Print
     ''' </summary>
     Public Function CreatePDF(ByVal DocID As Integer, ByVal ID As Integer, Optional ByVal Qry2 As String = "", Optional ByVal Qry3 As String = "", Optional ByVal Qry4 As String = "", Optional ByVal Qry5 As String = "", Optional ByVal Type As QryType = QryType.Report, Optional ByVal DocName As String = "") As String
         Dim Report = IO.GetReport(DocID)
-        Dim Tabulka As String = Report.Database.Tables.Select(Function(t) t.Name).FirstOrDefault
-        Report.RecordSelectionFormula = "{" & Tabulka & ".ID}=" & ID
+        Report.RecordSelectionFormula = VyberID(Report, ID)
         Dim Soubor As String = System.IO.Path.Combine(System.IO.Path.GetTempPath, DocName & ".pdf")
         Report.ExportToDisk(Soubor)
         Return Soubor

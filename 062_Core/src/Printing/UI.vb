@@ -110,9 +110,7 @@ Public Module UI
             Ixleza.Controls.UI.MsgboxTranslated("Pro tento doklad není k dispozici žádný tiskopis.", MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
-        Dim DocID As Integer = CInt(Tiskopisy.SelectedItem.DataValue)
-        Dim Tabulka As String = IO.GetReport(DocID).Database.Tables.Select(Function(t) t.Name).FirstOrDefault
-        Print.NahledTisk(DocID, "{" & Tabulka & ".ID}=" & ID, DocName:=Nazev)
+        Print.NahledTisk(CInt(Tiskopisy.SelectedItem.DataValue), CStr(ID), DocName:=Nazev)
     End Sub
 
     Public Sub EditReportSeting(ByVal IDReport As Integer)
