@@ -520,6 +520,18 @@ ALTER TABLE SYSTEM_Kontakty ADD
     SpisovaZnackaText nvarchar(200) NULL
 GO
 
+-- A partner card's archiving (FrmArchivace: by whom, when, why) and its information dialog
+-- (FrmInformace: who won the partner, the owner's lock by whom and when).
+ALTER TABLE SYSTEM_Kontakty ADD
+    Archivace_IDUzivatel int NULL,
+    Archivace_Datum datetime NULL,
+    Archivace_IDDuvod int NULL,
+    ID_Ziskal int NULL,
+    Vlastnik_Zamek int NULL,
+    Vlastnik_Zamek_IDOsoba int NULL,
+    Vlastnik_Zamek_Datum datetime NULL
+GO
+
 ALTER TABLE SYSTEM_Kontakty_Vystrahy ADD Dulezitost int NULL
 GO
 
@@ -536,18 +548,70 @@ CREATE TABLE SYSTEM_Kontakty_CustomInfo (
 )
 GO
 
+-- A partner's (or, under the negated ID, an order profile's) order settings as 038's
+-- CustomOrderConfiguration reads them: OrderCustom 0 standard, 1 own, 2 the profile
+-- OrderCustom_IDProfile; per order type whether it is allowed, the fallback warehouse, taking
+-- backorders, delivering by itself and the fallback transport.
 CREATE TABLE SYSTEM_Kontakty_Settings (
     ID int IDENTITY(1,1) PRIMARY KEY,
     IDPartner int NULL,
     IDStredisko int NULL,
-    BonusPointsType int NULL
+    BonusPointsType int NULL,
+    OrderCustom int NULL,
+    OrderCustom_IDProfile int NULL,
+    OrderCustom_Basic int NULL,
+    OrderCustom_Basic_IDAlternativeStock int NULL,
+    OrderCustom_Basic_TakeBO int NULL,
+    OrderCustom_Basic_AutoDelivery int NULL,
+    OrderCustom_Basic_IDTransport int NULL,
+    OrderCustom_Intraday int NULL,
+    OrderCustom_Intraday_IDAlternativeStock int NULL,
+    OrderCustom_Intraday_TakeBO int NULL,
+    OrderCustom_Intraday_AutoDelivery int NULL,
+    OrderCustom_Intraday_IDTransport int NULL,
+    OrderCustom_Stock int NULL,
+    OrderCustom_Stock_IDAlternativeStock int NULL,
+    OrderCustom_Stock_TakeBO int NULL,
+    OrderCustom_Stock_AutoDelivery int NULL,
+    OrderCustom_Stock_IDTransport int NULL,
+    OrderCustom_StockProducent int NULL,
+    OrderCustom_StockProducent_IDAlternativeStock int NULL,
+    OrderCustom_StockProducent_TakeBO int NULL,
+    OrderCustom_StockProducent_AutoDelivery int NULL,
+    OrderCustom_StockProducent_IDTransport int NULL,
+    OrderCustom_PersonalFast int NULL,
+    OrderCustom_PersonalFast_IDAlternativeStock int NULL,
+    OrderCustom_PersonalFast_TakeBO int NULL
 )
 GO
 
+-- The order rules per warehouse that 046's order settings (ctlOrderConfigStandard, Intraday, Stock,
+-- StockProducent) write and CustomOrderConfiguration reads: order type (0 standard, 2 intraday,
+-- 1 stock, 6 stock by producer), warehouse and its centre, the days it holds, transport, order,
+-- stock limitation, the time window and whether quantity and time alternatives are offered.
 CREATE TABLE SYSTEM_Kontakty_settingsOrder (
     ID int IDENTITY(1,1) PRIMARY KEY,
     IDPartner int NULL,
-    ActiveRule int NULL
+    ActiveRule int NULL,
+    IDOrderType int NULL,
+    IDSklad int NULL,
+    IDStredisko int NULL,
+    ValidMo int NULL,
+    ValidTu int NULL,
+    ValidWe int NULL,
+    ValidTh int NULL,
+    ValidFr int NULL,
+    ValidSa int NULL,
+    ValidSu int NULL,
+    IDDoprava int NULL,
+    SortIndex int NULL,
+    IDWhsOption int NULL,
+    OrderHourFrom int NULL,
+    OrderMinuteFrom int NULL,
+    OrderHour int NULL,
+    OrderMinute int NULL,
+    EnableQtyAlternative int NULL,
+    EnableTimeAlternative int NULL
 )
 GO
 

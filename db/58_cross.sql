@@ -4,8 +4,14 @@
 -- std_Vlastnosti_Produkty, SKLAD_CIS_Vlastnosti) and import sessions.
 
 -- Groups (SKLAD_Produkty rows of level 1) as the cross screens read them (ID_Nazev, ID_Level and
--- Nazev_2 come from 50_astzalohy.sql).
-ALTER TABLE SKLAD_Produkty ADD ID_Sortiment int NULL, Archivace int NULL, Popis nvarchar(250) NULL
+-- Nazev_2 come from 50_astzalohy.sql); the import's own numbers (mdi's Save_VlastniCislo and
+-- SaveUmisteni_Vlastni) by their maker (Reference), their location and the import that made them.
+ALTER TABLE SKLAD_Produkty ADD ID_Sortiment int NULL, Archivace int NULL, Popis nvarchar(250) NULL,
+    Reference nvarchar(100) NULL, Umisteni nvarchar(255) NULL, ID_Import int NULL
+GO
+-- The import that made a product name, and a name marked correct, which the import does not
+-- rename (mdi's Save_Nazev and JeNazevSpravny).
+ALTER TABLE SKLAD_CIS_Nazvy ADD ID_Import int NULL, Je_Spravny int NULL
 GO
 
 CREATE TABLE CROSS_CIS_TypyVyrobcu (

@@ -30,6 +30,7 @@ CREATE TABLE SYSTEM_Kontakty_Ceny (
     Rabat_Eshop float NULL,
     Marze_Procenta float NULL,
     Marze_Procenta_Min float NULL,
+    Marze_Castka float NULL,
     ValidTo datetime NULL
 )
 GO
@@ -59,11 +60,17 @@ CREATE TABLE SKLAD_Produkty_Cena_RCRules (
 )
 GO
 
+-- A supplier's pricing: inherited discounts, own setting or the leading supplier's, and what the
+-- prices are made from (046's FrmKopirovatDodavatele copies them to another supplier).
 ALTER TABLE SYSTEM_Kontakty ADD
     TvorbaCen_DeditSlevy_Zakladni int NULL,
     TvorbaCen_DeditSlevy int NULL,
     TvorbaCen_Podle int NULL,
-    ID_RidiciDodavatel int NULL
+    ID_RidiciDodavatel int NULL,
+    TvorbaCen_RidiciDodavatel int NULL,
+    TvorbaCen_zPultoveCeny int NULL,
+    TvorbaCen_zNkupniCeny int NULL,
+    TvorbaCen_zPevnychCen int NULL
 GO
 
 -- A product's reference-price rule (its group and subgroup are 72_inventura.sql's columns).

@@ -37,15 +37,28 @@ ALTER TABLE SYSTEM_Kontakty_SeznamKontaktu ADD
     Je_Hlavni int NULL
 GO
 
+-- A contact person's card (frmKartaOsoby): salutation, what to send, the name on labels, notes and
+-- the login to the partners' web with its payment right and mobile.
 ALTER TABLE SYSTEM_Kontakty_Osoby ADD
     Pohlavi int NULL,
     ID_Funkce int NULL,
     ID_Oddeleni int NULL,
-    DatumNarozeni datetime NULL
+    DatumNarozeni datetime NULL,
+    Osloveni nvarchar(50) NULL,
+    PosilatPostu int NULL,
+    PosilatSMS int NULL,
+    TisknoutJmenoNaStitek int NULL,
+    Poznamky nvarchar(max) NULL,
+    NPLogin nvarchar(50) NULL,
+    NPPassword nvarchar(50) NULL,
+    NPAllowPayment int NULL,
+    NPContactMobile nvarchar(15) NULL
 GO
 
+-- When and by whom a warning was made (Add_Vystraha).
 ALTER TABLE SYSTEM_Kontakty_Vystrahy ADD
-    Datum datetime NULL
+    Datum datetime NULL,
+    IDUzivatel int NULL
 GO
 
 ALTER TABLE SYSTEM_Kontakty_Settings ADD

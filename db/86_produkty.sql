@@ -8,6 +8,11 @@ GO
 ALTER TABLE SKLAD_Produkty ADD Je_Hlavni int NULL
 GO
 
+-- 022 Produkty: a service group's counter price (Edit_Skupina_Pult_Sluzba) and its margin in per
+-- cent (Synaptic_Podpora_Ceny).
+ALTER TABLE SKLAD_Produkty ADD Cena_Pultova float NULL, Cena_Marze_Procenta float NULL
+GO
+
 -- A product's properties with their units (AX_Obaly lists them, Add_Obal edits and deletes them).
 CREATE TABLE SKLAD_Produkty_Vlastnosti (
     ID int IDENTITY(1,1) PRIMARY KEY,

@@ -10,12 +10,15 @@ GO
 -- Rows of the replacements import: the replacement group and its brand, and the note.
 ALTER TABLE IMPORT_DiffDatabase ADD Skupina2 nvarchar(255) NULL, Vyrobce2 nvarchar(255) NULL, Poznamka nvarchar(max) NULL
 GO
--- Replacements (substitutes) of product groups: ID_Nahrada may replace ID_Produkt.
+-- Replacements (substitutes) of product groups: ID_Nahrada may replace ID_Produkt; 057's import
+-- (mdi's Save_Nahrada) writes the direction of the replacement and the import.
 CREATE TABLE SKLAD_Produkty_Nahrady (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Produkt int NULL,
     ID_Nahrada int NULL,
-    Poznamka nvarchar(max) NULL
+    Poznamka nvarchar(max) NULL,
+    ID_TypNahrady int NULL,
+    ID_Import int NULL
 )
 GO
 -- A group's catalogue number and bar code (the import of groups, ImportSkupinProduktu).

@@ -102,11 +102,14 @@ CREATE TABLE SKLAD_Produkty_EshopStructure_Connection (
     ID_Slozka int NULL
 )
 GO
--- The free group numbers offered by the new-group wizard (FrmNoveCislo, Synaptic_Produkty_Cisla).
+-- The free group numbers offered by the new-group wizard (FrmNoveCislo, Synaptic_Produkty_Cisla),
+-- with the user who added one and when (Synaptic_Produkty_Cisla, FrmNavrhar, tool_BarcodeGenerator).
 CREATE TABLE SKLAD_Produkty_VolnaCisla (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Cislo nvarchar(50) NULL,
-    Popis nvarchar(250) NULL
+    Popis nvarchar(250) NULL,
+    ID_Uzivatel int NULL,
+    Datum datetime NULL
 )
 GO
 -- Group prices in a foreign currency (ctlCenySkupin): the discount amount and the margin.

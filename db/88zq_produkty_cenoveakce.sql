@@ -29,6 +29,11 @@ ALTER TABLE SKLAD_Produkty_Akce ADD
     HTML nvarchar(max) NULL
 GO
 
+-- When an action's item was ended (038's CenoveAkce closes items whose stock ran out;
+-- Add_ProduktAkcePolozka shows it).
+ALTER TABLE SKLAD_Produkty_Akce_Polozky ADD ClosedDate datetime NULL
+GO
+
 -- Items for points: a product group's points (ID_Typ 1) or a structure group's coefficient (ID_Typ 2).
 CREATE TABLE SKLAD_Produkty_Akce_PolozkyZaBody (
     ID int IDENTITY(1,1) PRIMARY KEY,

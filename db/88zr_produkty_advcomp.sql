@@ -11,7 +11,8 @@ CREATE TABLE SYSTEM_Kontakty_ConcurencyPriceList (
     Cena_Cizi float NULL,
     Kurz float NULL,
     Cena float NULL,
-    Datum datetime NULL
+    Datum datetime NULL,
+    ID_Uzivatel int NULL
 )
 GO
 
