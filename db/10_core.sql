@@ -138,7 +138,8 @@ CREATE TABLE PROVOZOVNY_CIS_Strediska (
 GO
 
 -- Warehouses (sklady): level 1 main warehouses, level 2 under ID_Parent (020 main window,
--- 038 SettingForIxlezaWeb).
+-- 038 SettingForIxlezaWeb). A delivery note made from an order (038 Sklad.Vydejka.CreateFromOrder)
+-- prints by itself where FULLEDI_AutoPrint is 1: report FULLEDI_AutoPrintSpecIDReport on the station named.
 CREATE TABLE PROVOZOVNY_CIS_Sklady (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Provozovna int NULL,
@@ -154,6 +155,9 @@ CREATE TABLE PROVOZOVNY_CIS_Sklady (
     IsMainStock int NULL,
     EshopFictiveState int NULL,
     EshopFictiveStateShow int NULL,
-    EshopTooltip nvarchar(255) NULL
+    EshopTooltip nvarchar(255) NULL,
+    FULLEDI_AutoPrint int NULL,
+    FULLEDI_AutoPrintStation nvarchar(100) NULL,
+    FULLEDI_AutoPrintSpecIDReport int NULL
 )
 GO

@@ -51,8 +51,17 @@ CREATE TABLE SMLOUVY_Polozky (
 )
 GO
 
--- The contract a document belongs to (its items' list, the contract list's balance).
-ALTER TABLE DOKLADY ADD ID_Smlouva int NULL
+-- The contract a document belongs to (its items' list, the contract list's balance), and the
+-- amounts by VAT rate (exempt, reduced, basic; base, tax, total, and in the foreign currency) that
+-- a contract's item (AddSmlouvaPolozka) saves and reads back.
+ALTER TABLE DOKLADY ADD ID_Smlouva int NULL,
+    Castka_Zaklad_Osvobozena decimal(18,2) NULL, Castka_Zaklad_Snizena decimal(18,2) NULL,
+    Castka_Dan_Snizena decimal(18,2) NULL, Castka_Celkem_Snizena decimal(18,2) NULL,
+    Castka_Zaklad_Zakladni decimal(18,2) NULL, Castka_Dan_Zakladni decimal(18,2) NULL,
+    Castka_Celkem_Zakladni decimal(18,2) NULL, Castka_Zaklad_Osvobozena_Cizi decimal(18,2) NULL,
+    Castka_Zaklad_Snizena_Cizi decimal(18,2) NULL, Castka_Dan_Snizena_Cizi decimal(18,2) NULL,
+    Castka_Celkem_Snizena_Cizi decimal(18,2) NULL, Castka_Zaklad_Zakladni_Cizi decimal(18,2) NULL,
+    Castka_Dan_Zakladni_Cizi decimal(18,2) NULL, Castka_Celkem_Zakladni_Cizi decimal(18,2) NULL
 GO
 
 -- Code lists 48001 (types of contract) and 48002 (positions of the parties), as

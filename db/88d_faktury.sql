@@ -77,9 +77,11 @@ $$;
 GO
 
 -- Bonus programme: the points an item is sold for, the customer's points and open receivables
--- stored on the document when printed, the group's point value, and the item a spending belongs to.
+-- stored on the document when printed, the group's point value, and the item a spending belongs to;
+-- a discount item paid with points (052 Add_Polozka_Sleva) is marked 1.
 ALTER TABLE DOKLADY_Polozky ADD
-    BonusPoints float NULL
+    BonusPoints float NULL,
+    BonusPointsDiscount int NULL
 GO
 
 ALTER TABLE DOKLADY ADD

@@ -5,6 +5,17 @@
 ALTER TABLE DOKLADY ADD Je_MimoIS int NULL, ID_TypZalohy int NULL
 GO
 
+-- A received document's transport details (Doklad_Preprava): the carrier, the group and transport
+-- packaging (count, kind of code lists 139/140, material of 142, weight), planned and, with _2, as
+-- delivered, and the gross and net weight and volume.
+ALTER TABLE DOKLADY ADD ID_Dopravce int NULL, ObalSkup_Pocet int NULL, ObalPrep_Pocet int NULL,
+    ID_ObalSkupinovy int NULL, ID_OBalPrepravni int NULL, ID_ObalSkup_Material int NULL, ID_ObalPrep_Material int NULL,
+    ObalSkup_Hmotnost float NULL, ObaPrep_Hmotnost float NULL, ObalSkup_Pocet_2 int NULL, ObalPrep_Pocet_2 int NULL,
+    ID_ObalSkupinovy_2 int NULL, ID_OBalPrepravni_2 int NULL, ID_ObalSkup_Material_2 int NULL,
+    ID_ObalPrep_Material_2 int NULL, ObalSkup_Hmotnost_2 float NULL, ObaPrep_Hmotnost_2 float NULL,
+    Hmotnost_Brutto float NULL, Hmotnost_Netto float NULL, Objem float NULL
+GO
+
 ALTER TABLE SYSTEM_Kontakty ADD ImportFields nvarchar(max) NULL
 GO
 

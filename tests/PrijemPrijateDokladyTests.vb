@@ -189,4 +189,28 @@ Public Class PrijemPrijateDokladyTests
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID=@ID", ID)))
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The received invoice's transport details (Doklad_Preprava, as the editors' BtnDoprava_Click
+    ''' open it) show without an error box, and the gross weight typed is saved with OK.
+    ''' </summary>
+    <Fact>
+    Public Sub Doklad_Preprava_OpensAndSavesTheWeight()
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, IDDodavatel, IDDodavatel, 1, "FP-009-PREP", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        Core.[Shared].ErrorHandler.IsUiEnabled = True
+        Try
+            Dialogy(Sub()
+                        Using F As New Doklad_Preprava(ID)
+                            F.ShowDialog()
+                        End Using
+                    End Sub,
+                    Sub(F)
+                        Find(Of Ixleza.Controls.INumericEditor)(F, "nm_VahaCelkova").Value = 12.5
+                        Klik(Find(Of Control)(F, "BtnOK"))
+                    End Sub)
+        Finally
+            Core.[Shared].ErrorHandler.IsUiEnabled = False
+        End Try
+        Assert.Equal(12.5, CDbl(Value("SELECT Hmotnost_Brutto FROM DOKLADY WHERE ID=@ID", ID)))
+    End Sub
 End Class
