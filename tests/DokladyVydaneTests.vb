@@ -311,4 +311,33 @@ Public Class DokladyVydaneTests
             Assert.Equal(Dobropis, CInt(Najit(F, Ocekavane).Cells("ID").Value))
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The credit note that CreateDobropis makes opens from the list (double-click) in its editor
+    ''' without an error box, in the accounting month and year of its date.
+    ''' </summary>
+    <Fact>
+    Public Sub CreateDobropis_TheCreditNoteOpensInItsPeriod()
+        Dim ID = Faktura("T052E-12")
+        Dim Obdobi As String = Nothing
+        MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
+        Application.DoEvents()
+        Using F = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
+            Najit(F, "T052E-12")
+            Nastroj(F, "CreateDobropis")
+            Dim R = Najit(F, CStr(Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID_OriginDocument=@ID AND ID_DruhDokladu=8", ID)))
+            Core.[Shared].ErrorHandler.IsUiEnabled = True
+            Try
+                Dialogy(Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Core.IxleZaGrid)(F, "Grd"), {New DataGridViewCellEventArgs(0, R.Index)}),
+                        Sub(Editor)
+                            Obdobi = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Editor, "CboMesic").Value & "/" & Find(Of Ixleza.Controls.INumericEditor)(Editor, "nm_Rok").Value
+                            Klik(Find(Of Control)(Editor, "BtnStorno"))
+                        End Sub)
+            Finally
+                Core.[Shared].ErrorHandler.IsUiEnabled = False
+            End Try
+        End Using
+        Assert.Empty(Shown)
+        Assert.Equal(Now.Month & "/" & Now.Year, Obdobi)
+    End Sub
 End Class

@@ -164,15 +164,16 @@ Partial Public Class Doklad
     End Function
 
     ''' <summary>
-    ''' Kopie vydaneho dokladu ID jako novy doklad druhu Druh (dnesni datum, uzivatel a stredisko
-    ''' relace): s Negate se polozky zapisi zaporne (dobropis, storno doklad), se Storno je nova kopie
-    ''' storno dokladem dokladu ID (StornoDoklad), s Polozky se kopiruji polozky (s odkazem na puvodni
-    ''' polozku), s Adresy adresy odberatele a prijemce, s Poznamka poznamka. Vraci ID noveho dokladu.
+    ''' Kopie vydaneho dokladu ID jako novy doklad druhu Druh (dnesni datum, splatnost, DUZP a ucetni
+    ''' obdobi jako Create, uzivatel a stredisko relace): s Negate se polozky zapisi zaporne (dobropis,
+    ''' storno doklad), se Storno je nova kopie storno dokladem dokladu ID (StornoDoklad), s Polozky se
+    ''' kopiruji polozky (s odkazem na puvodni polozku), s Adresy adresy odberatele a prijemce, s
+    ''' Poznamka poznamka. Vraci ID noveho dokladu.
     ''' </summary>
     Public Shared Function Copy(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal Druh As Enums.Druhy, ByVal Negate As Boolean, ByVal Storno As Boolean, ByVal Polozky As Boolean, ByVal Adresy As Boolean, ByVal Poznamka As Boolean) As Integer
         Dim Adr As String = "Adresa_ODB_Nazev, Adresa_ODB_Ulice, Adresa_ODB_Mesto, Adresa_ODB_PSC, Adresa_ODB_ICO, Adresa_ODB_DIC, Adresa_PRJ_Nazev, Adresa_PRJ_Ulice, Adresa_PRJ_Mesto, Adresa_PRJ_PSC"
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Doprava, ID_Stredisko, ID_Sklad, ID_Uzivatel, ID_Mena, ID_Mena_Cizi, Kurz, Kurz2, Je_Zahranicni, TypCeny, ID_OriginDocument, StornoDoklad, Castka, Castka_Celkem, Poznamka" & If(Adresy, ", " & Adr, "") & ") " &
-                                 "SELECT ID_TypDokladu, @Druh, getdate(), ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Doprava, @Stredisko, @Sklad, @Uzivatel, ID_Mena, ID_Mena_Cizi, Kurz, Kurz2, Je_Zahranicni, TypCeny, ID, @Storno, 0, 0, " & If(Poznamka, "Poznamka", "''") & If(Adresy, ", " & Adr, "") & " FROM DOKLADY WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Doprava, ID_Stredisko, ID_Sklad, ID_Uzivatel, ID_Mena, ID_Mena_Cizi, Kurz, Kurz2, Je_Zahranicni, TypCeny, ID_OriginDocument, StornoDoklad, Castka, Castka_Celkem, Datum_Splatnost, Datum_ZdanPlneni, UCT_Mesic, UCT_Rok, Poznamka" & If(Adresy, ", " & Adr, "") & ") " &
+                                 "SELECT ID_TypDokladu, @Druh, getdate(), ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Doprava, @Stredisko, @Sklad, @Uzivatel, ID_Mena, ID_Mena_Cizi, Kurz, Kurz2, Je_Zahranicni, TypCeny, ID, @Storno, 0, 0, getdate(), getdate(), MONTH(getdate()), YEAR(getdate()), " & If(Poznamka, "Poznamka", "''") & If(Adresy, ", " & Adr, "") & " FROM DOKLADY WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
         Dim NoveID As Integer
         Try
             cm.Parameters.AddWithValue("@Druh", CInt(Druh))
