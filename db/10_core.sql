@@ -127,13 +127,22 @@ CREATE TABLE PROVOZOVNY (
 )
 GO
 
--- Centres (strediska) of a branch (038 Strediska, SettingForBankaPokladnaUhrady; 020 main window).
+-- Centres (strediska) of a branch (038 Strediska, SettingForBankaPokladnaUhrady; 020 main window):
+-- a separate company's own bank account and bank (SettingForBankaPokladnaUhrady), and whether and
+-- how a customer order made for the centre is printed (038 Objednavky.Odberatele.Objednavka.PrintOrder).
 CREATE TABLE PROVOZOVNY_CIS_Strediska (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Provozovna int NULL,
     Number nvarchar(20) NULL,
     Nazev nvarchar(100) NULL,
-    ADR_JinaFirma int NULL
+    ADR_JinaFirma int NULL,
+    ADR_BankUcet nvarchar(50) NULL,
+    ADR_BankUcetBanka nvarchar(100) NULL,
+    PrintOrder int NULL,
+    PrintVS int NULL,
+    Print_IDReport int NULL,
+    Print_PrinterName nvarchar(255) NULL,
+    Print_VSName nvarchar(100) NULL
 )
 GO
 

@@ -213,7 +213,8 @@ CREATE TABLE UZIVATELE_Role_Sekce (
 )
 GO
 
--- A supplier's delivery times (ctlDeliveryTimes; 038 SettingForIxlezaWeb.GetDeliveryTimes).
+-- A supplier's delivery times (ctlDeliveryTimes; 038 SettingForIxlezaWeb.GetDeliveryTimes and
+-- Transport.DeliveryTimes, which also read the supplier's branch a time is for).
 CREATE TABLE DELIVERY_Times (
     ID int IDENTITY(1,1) PRIMARY KEY,
     IDTyp int NULL,
@@ -222,7 +223,8 @@ CREATE TABLE DELIVERY_Times (
     TimeFromHour int NULL,
     TimeFromMinute int NULL,
     DeliveryHour int NULL,
-    DeliveryMinute int NULL
+    DeliveryMinute int NULL,
+    IDDodavatelPobocka int NULL
 )
 GO
 

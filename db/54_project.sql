@@ -9,7 +9,10 @@ CREATE TABLE PROJECT (
 )
 GO
 
--- A task (Core.NETCore.Project.Item.Create; AddItem edits it).
+-- A task (Core.NETCore.Project.Item.Create; AddItem edits it), with its resources as text, which a
+-- project's task list (ctlProjectTasks) shows and groups by, and how it recurs (frmRecurrency, opened
+-- from AddItem): the number of repeats, on chosen weekdays (Recurrence_Day, Recurrence_Day_1..7 from
+-- Monday), monthly on a day of the month or yearly on a day of a month.
 CREATE TABLE PROJECT_Items (
     ID int IDENTITY(1,1) PRIMARY KEY,
     IDProject int NULL,
@@ -30,6 +33,7 @@ CREATE TABLE PROJECT_Items (
     TaskName nvarchar(250) NULL,
     TaskGroup nvarchar(50) NULL,
     PartnerName nvarchar(250) NULL,
+    Resources nvarchar(250) NULL,
     Description nvarchar(max) NULL,
     Priority int NULL,
     CreatedDate datetime NULL,
@@ -50,6 +54,20 @@ CREATE TABLE PROJECT_Items (
     TaskRejectedDate datetime NULL,
     TaskRejectedReason nvarchar(250) NULL,
     Recurrence int NULL,
+    Recurrence_Count int NULL,
+    Recurrence_Day int NULL,
+    Recurrence_Day_1 int NULL,
+    Recurrence_Day_2 int NULL,
+    Recurrence_Day_3 int NULL,
+    Recurrence_Day_4 int NULL,
+    Recurrence_Day_5 int NULL,
+    Recurrence_Day_6 int NULL,
+    Recurrence_Day_7 int NULL,
+    Recurrence_Month int NULL,
+    Recurrence_Month_DayInMonth int NULL,
+    Recurrence_Year int NULL,
+    Recurrence_Year_MonthInYear int NULL,
+    Recurrence_Year_DayInMonth int NULL,
     ViewInEvents int NULL,
     EventDate datetime NULL,
     HasComment int NULL,
@@ -77,6 +95,7 @@ GO
 
 CREATE TABLE PROJECT_Items_Recurrence (
     ID int IDENTITY(1,1) PRIMARY KEY,
+    IDProject int NULL,
     IDProjectItem int NULL,
     RecurDate datetime NULL,
     TaskStarted int NULL,

@@ -98,7 +98,9 @@ CREATE TABLE KALENDAR_Svatky (
 GO
 
 -- Kinds of work of a day (frm_DruhPrace_Edit): working hours and break (PdOd/PdDo, PrOd/PrDo),
--- order in the menus (Poradi), offered in the work sheet's menu (Nabizet), counts as work (JePrace).
+-- order in the menus (Poradi), offered in the work sheet's menu (Nabizet), counts as work (JePrace),
+-- has a break (JePrestavka) and allows an interruption (JePreruseni), flags that the kind's editor and
+-- the work sheet's day editor (frm_UkoloveListy_Edit) read as Boolean: not set on the fixed kinds.
 CREATE TABLE PRACOVNIVYKAZY_DruhPrace (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Nazev nvarchar(100) NULL,
@@ -108,7 +110,9 @@ CREATE TABLE PRACOVNIVYKAZY_DruhPrace (
     PdOd datetime NULL,
     PdDo datetime NULL,
     PrOd datetime NULL,
-    PrDo datetime NULL
+    PrDo datetime NULL,
+    JePrestavka bit NULL DEFAULT 0,
+    JePreruseni bit NULL DEFAULT 0
 )
 GO
 
@@ -272,9 +276,11 @@ CREATE TABLE PERSONALISTIKA_SrazkyZeMzdy (
     SrazkaKym nvarchar(100) NULL,
     CisloUctu nvarchar(50) NULL,
     VyseCelkova decimal(18,2) NULL,
+    VyseCelkova_Mena int NULL,
     PocetSrazek int NULL,
     PrvniSrazka_Mesic int NULL,
     PrvniSrazka_Rok int NULL,
+    PrvniSrazka_Value int NULL,
     Aktivni int NULL,
     Zamknuto int NULL,
     DatumZavedeni datetime NULL,

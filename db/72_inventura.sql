@@ -106,9 +106,16 @@ CREATE TABLE INVENTURA_PrijemVydej (
 )
 GO
 
+-- An inventory line as its editor (EditPolozka) shows and saves it: group and product, the quantity
+-- on stock, the quantity counted and their difference.
 CREATE TABLE INVENTURA_Polozky (
     ID int PRIMARY KEY,
-    ID_Inventura int NULL
+    ID_Inventura int NULL,
+    ID_Produkt int NULL,
+    ID_Podprodukt int NULL,
+    Mnozstvi_Sklad float NULL,
+    Mnozstvi_Skutecne float NULL,
+    Rozdil float NULL
 )
 GO
 

@@ -11,6 +11,9 @@ ALTER TABLE GLOBAL_Tasks ADD
     LIC_IDMena int NULL
 GO
 
+-- A licence line (frmLicenceItem) with its price as the line's price panel (ctlLicencePrice) saves
+-- and reloads it: VAT rate, unit, counter, net and discounted prices in both currencies, VAT,
+-- discount, purchase price and rate.
 CREATE TABLE GLOBAL_Tasks_Licences (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Licence int NULL,
@@ -23,7 +26,26 @@ CREATE TABLE GLOBAL_Tasks_Licences (
     ValidFrom datetime NULL,
     ValidTo datetime NULL,
     InvoiceFrom datetime NULL,
-    InvoiceTo datetime NULL
+    InvoiceTo datetime NULL,
+    ID_Partner int NULL,
+    LicenceGUID nvarchar(50) NULL,
+    ID_DPH int NULL,
+    DPHSazba float NULL,
+    Sleva_Procenta float NULL,
+    Sleva_Castka float NULL,
+    Sleva_Castka_Cizi float NULL,
+    Cena_MJ_Pult float NULL,
+    Cena_MJ float NULL,
+    Cena_MJ_Cizi float NULL,
+    Cena_Celkem float NULL,
+    Cena_Celkem_Cizi float NULL,
+    Cena_MJ_DPH float NULL,
+    Cena_Celkem_DPH float NULL,
+    Cena_Celkem_DPH_Cizi float NULL,
+    Cena_MJ_PoSleve float NULL,
+    Cena_MJ_PoSleve_Cizi float NULL,
+    Cena_MJ_Nakupni float NULL,
+    Kurz float NULL
 )
 GO
 

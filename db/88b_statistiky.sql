@@ -35,7 +35,9 @@ ALTER TABLE OBJEDNAVKY_Polozky ADD
 GO
 
 -- The customers' baskets that the overview of baskets (sklad_PrehledKosiku, report 90) lists, with
--- the basket states; the columns are those of 016's basket list (AX_Manager_Kosik_Prehled).
+-- the basket states; the columns are those of 016's basket list (AX_Manager_Kosik_Prehled), and
+-- the rate of a row in a foreign currency, its total and VAT in that currency and whether it was
+-- saved, as 016's row editors (Frm_Akce, FrmAkceSluzba) read and save them.
 CREATE TABLE SKLAD_Kosik (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Produkt int NULL,
@@ -48,7 +50,12 @@ CREATE TABLE SKLAD_Kosik (
     Mnozstvi_Pozadavek float NULL,
     Mnozstvi_Rezervace float NULL,
     Mnozstvi_Objednavka float NULL,
-    IS_Deleted int NULL
+    IS_Deleted int NULL,
+    Kurz float NULL,
+    Cena_Celkem_Cizi float NULL,
+    Cena_MJ_DPH_Cizi float NULL,
+    Cena_Celkem_DPH_Cizi float NULL,
+    Saved int NULL
 )
 GO
 

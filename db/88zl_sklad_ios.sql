@@ -77,6 +77,7 @@ CREATE TABLE GLOBAL_SuplierDownConfiguration (
     ID int NOT NULL PRIMARY KEY,
     SET_ID int NULL,
     Name nvarchar(255) NULL,
+    Description nvarchar(255) NULL,
     XmlConfig nvarchar(max) NULL,
     XmlConfigMapings nvarchar(max) NULL,
     XML_Configuration nvarchar(max) NULL
