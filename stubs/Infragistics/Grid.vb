@@ -1865,6 +1865,34 @@ Namespace Infragistics.Win.UltraWinGrid
             ElseIf Not SelectionInChild Then
                 Return
             End If
+            ReportSelection()
+        End Sub
+
+        ''' <summary>The rows that AfterSelectChange last reported as selected (a new binding makes new rows).</summary>
+        Private _reported As DataGridViewRow() = {}
+        Private _emptyPending As Boolean
+        ''' <summary>
+        ''' Raises AfterSelectChange when Selected.Rows holds another set of rows than it last reported.
+        ''' The DataGridView empties its selection on the way to the next one (binding, Selected.Rows.Clear,
+        ''' a row's activation): an empty selection is reported only if it still stands once the
+        ''' messages waiting have run.
+        ''' </summary>
+        Private Sub ReportSelection()
+            If IsDisposed OrElse Disposing Then Return
+            Dim Keys = Selected.Rows.Select(Function(r) r.Shown).ToArray
+            If Keys.Length = 0 Then
+                If _emptyPending OrElse Not IsHandleCreated Then Return
+                _emptyPending = True
+                BeginInvoke(New MethodInvoker(Sub()
+                                                  _emptyPending = False
+                                                  If Not IsDisposed AndAlso Selected.Rows.Count = 0 AndAlso _reported.Length > 0 Then RaiseSelectChange({})
+                                              End Sub))
+            ElseIf Not Keys.SequenceEqual(_reported) Then
+                RaiseSelectChange(Keys)
+            End If
+        End Sub
+        Private Sub RaiseSelectChange(Keys As DataGridViewRow())
+            _reported = Keys
             RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs(GetType(UltraGridRow)))
         End Sub
 
@@ -2029,7 +2057,12 @@ Namespace Infragistics.Win.UltraWinGrid
                 ChildGrid.ClearSelection()
                 ChildGrid._clearing = False
             End If
-            RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs(GetType(UltraGridRow)))
+            ReportSelection()
+        End Sub
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            ' An empty selection that came before the grid had its window is reported now.
+            If ParentGrid Is Nothing Then ReportSelection()
         End Sub
         Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)
             MyBase.OnCellDoubleClick(e)
