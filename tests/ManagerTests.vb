@@ -5,7 +5,7 @@ Imports Infragistics.Win.UltraWinGrid
 ''' <summary>
 ''' 016 Manager on the SQL Server stand-in: the contact centre's basket (AX_Manager_Kosik, as
 ''' frmContactCenter hosts it) and its list (ctlKosik); the contact centre itself (MANAGER_1) with the
-''' partner's credit and turnover panels.
+''' partner's credit and turnover panels, and its catalogue search opening the product list.
 ''' </summary>
 <Collection("Start")>
 Public Class ManagerTests
@@ -29,6 +29,7 @@ Public Class ManagerTests
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt" & Ours & ")")
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt" & Ours)
         Value("DELETE FROM SKLAD_Kosik WHERE ID_Zakaznik" & Ours)
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt IN (SELECT ID FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'TEST016%')")
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'TEST016%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016%'")
     End Sub
@@ -101,6 +102,64 @@ Public Class ManagerTests
         Finally
             F.Close()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' MANAGER_1 through the main window: the customer found by name, a group's code searched in the
+    ''' catalogue (Katalog); the product list (frmListProducts) opens with the group's products and no
+    ''' error box on the way, and its stock card tool follows the row activated.
+    ''' </summary>
+    <Fact>
+    Public Sub CatalogueSearchOpensTheProductListWithoutErrors()
+        Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016KG')")
+        Dim Produkty = {Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, Priorita) VALUES (2, " & Skupina & ", N'TEST016KP1', 1)"),
+                        Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, Priorita) VALUES (2, " & Skupina & ", N'TEST016KP2', 5)")}
+        Value("INSERT INTO SKLAD_Karty (ID_Produkt, ID_Sklad, MJ_FIFO, FIFO_Cena) VALUES (@ID, " & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & ", 4, 100)", Produkty(0))
+        Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel, ID_Mena) VALUES (N'Test 016 Katalog', 0, 1, " & Core.NETCore.WorldRegions.Currency.Currency.ID & ")")
+        Core.NETCore.Manager.Manager.SetNew(IxleZa.Manager.PCL.GetNew)
+        MainWindow.RunModule("MANAGER_1")
+        Dim F = IxleZa.Manager.Manager.DefaultManagerInterface
+        Dim Zpravy As New List(Of String), Radky As Integer() = Nothing, Karty As New List(Of Boolean)
+        Try
+            Dim Hledat = Find(Of Control)(Find(Of Ixleza.Partneri.ctlPartner)(F, "AX_Zakaznik1"), "TxtHledatFirmu")
+            Hledat.Text = "Test 016 Katalog"
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Hledat, {New KeyEventArgs(Keys.Enter)})
+            Assert.Equal(Zakaznik, Find(Of Ixleza.Partneri.ctlPartner)(F, "AX_Zakaznik1").IDKontakt)
+            Find(Of Ixleza.Tecdoc.ctlCarSearch)(F, "txtHledat").Text = "TEST016KG"
+            Core.[Shared].ErrorHandler.IsUiEnabled = True
+            Using Tick As New Timer With {.Interval = 100}
+                AddHandler Tick.Tick, Sub()
+                                          For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
+                                              If m.GetType.Name = "MessageBoxForm" Then
+                                                  Zpravy.Add(CStr(m.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(m)))
+                                                  m.Close()
+                                              ElseIf TypeOf m Is IxleZa.Manager.frmListProducts AndAlso Radky Is Nothing Then
+                                                  Dim Grd = Find(Of UltraGrid)(m, "Grd")
+                                                  Radky = Grd.Rows.Cast(Of UltraGridRow).Select(Function(r) CInt(r.Cells("IDPodprodukt").Value)).ToArray
+                                                  ' The stock card tool follows the row activated (as by a click): only the first product has a card.
+                                                  Dim Karta = CType(m.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m), Ixleza.Controls.IToolbar).Tools("mn_SKP").SharedProps
+                                                  m.BeginInvoke(New MethodInvoker(Sub()
+                                                                                      For Each Produkt In Produkty.Reverse
+                                                                                          Grd.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("IDPodprodukt").Value) = Produkt).Activate()
+                                                                                          Application.DoEvents()
+                                                                                          Karty.Add(Karta.Enabled)
+                                                                                      Next
+                                                                                      m.Close()
+                                                                                  End Sub))
+                                              End If
+                                          Next
+                                      End Sub
+                Tick.Start()
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(F, "btnKatalog"), {EventArgs.Empty})
+                Tick.Stop()
+            End Using
+        Finally
+            Core.[Shared].ErrorHandler.IsUiEnabled = False
+            F.Close()
+        End Try
+        Assert.Empty(Zpravy)
+        Assert.Equal(Produkty, Radky.OrderBy(Function(x) x))
+        Assert.Equal({False, True}, Karty)
     End Sub
 
     ''' <summary>
