@@ -55,7 +55,7 @@ Public Class ManagerKosikTests
     ''' Clicks the basket's close button; Act gets the close dialog (frmFinishBasket) when it shows.
     ''' Returns the text of any message box shown meanwhile (answered with OK).
     ''' </summary>
-    Private Shared Function Zavrit(K As IxleZa.Manager.AX_Manager_Kosik, Act As Action(Of Form)) As String
+    Friend Shared Function Zavrit(K As IxleZa.Manager.AX_Manager_Kosik, Act As Action(Of Form)) As String
         Dim Zpravy As String = "", Chyba As Exception = Nothing, Pokusu As Integer
         Using Tick As New Timer With {.Interval = 100}
             AddHandler Tick.Tick, Sub()

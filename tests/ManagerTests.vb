@@ -27,7 +27,12 @@ Public Class ManagerTests
         Threading.Thread.CurrentThread.CurrentCulture = Kultura
         Ixleza.Controls.TSaver.ActiveLanguage = Language
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt" & Ours & ")")
+        Value("DELETE FROM DOKLADY_DPH WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt" & Ours & ")")
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt" & Ours)
+        Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Dodavatel" & Ours)
+        Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka IN (SELECT ID FROM OBJEDNAVKY WHERE ID_Kontakt" & Ours & ")")
+        Value("DELETE FROM OBJEDNAVKY WHERE ID_Kontakt" & Ours)
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt IN (SELECT ID FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'TEST016%')")
         Value("DELETE FROM SKLAD_Kosik WHERE ID_Zakaznik" & Ours)
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'TEST016%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016%'")
@@ -98,6 +103,46 @@ Public Class ManagerTests
             Assert.Equal(Format(10000.0, "# ### ##0"), Find(Of Control)(Kredit, "lblCelkem").Text)
             Assert.True(Find(Of Control)(Kredit, "picWarning").Visible)
             Assert.Equal(Format(3500.0, "# ### ##0"), Find(Of Control)(Obrat, "lblAktual").Text)
+        Finally
+            F.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A counter sale in MANAGER_1 opened from the main window: the customer chosen (no recipient of
+    ''' its own), a product from stock put in the basket at its price, the basket closed in
+    ''' frmFinishBasket with Faktura: a numbered issued invoice for the customer holds that item and
+    ''' the basket row is closed (state 2), with no error box; the next row closed with Paragon makes
+    ''' a receipt the same way.
+    ''' </summary>
+    <Fact>
+    Public Sub ContactCentreSellsTheBasketOnAnInvoiceAndAReceipt()
+        Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016S')")
+        Dim Produkt = Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, " & Skupina & ", N'TEST016T')")
+        Value("INSERT INTO SKLAD_Karty (ID_Produkt, ID_Sklad, MJ_FIFO, FIFO_Cena) VALUES (@ID, " & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & ", 10, 50)", Produkt)
+        Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel, ID_Mena) VALUES (N'Test 016 D', 0, 1, " & Core.NETCore.WorldRegions.Currency.Currency.ID & ")")
+        MainWindow.RunModule("MANAGER_1")
+        Core.NETCore.Manager.Manager.GetInterface.ShowDefaultInterface(Zakaznik, 0)
+        Dim F = IxleZa.Manager.Manager.DefaultManagerInterface
+        Try
+            Dim K = Find(Of IxleZa.Manager.AX_Manager_Kosik)(F, "AX_Manager_Kosik1")
+            Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(F, "tbbBottmWorkplace").Tabs("Kosik").Selected = True
+            For Each Doklad In {"btnFaktura", "btnParagon"}
+                Dim Radek = K.Add(Produkt, 1, 0, 0, True, 121, 100, 0)
+                Dim Zpravy As String
+                Core.[Shared].ErrorHandler.IsUiEnabled = True
+                Try
+                    Zpravy = ManagerKosikTests.Zavrit(K, Sub(d) Find(Of Button)(d, Doklad).PerformClick())
+                Finally
+                    Core.[Shared].ErrorHandler.IsUiEnabled = False
+                End Try
+                Assert.Equal("", Zpravy)
+                Assert.Equal(2, CInt(Value("SELECT ID_Stav FROM SKLAD_Kosik WHERE ID=@ID", Radek)))
+                Dim ID = CInt(Value("SELECT max(ID_Doklad) FROM DOKLADY_Polozky WHERE ID_Produkt=@ID AND Mnozstvi_Vydej=1 AND Cena_Celkem_PoSleve=100", Produkt))
+                Assert.Equal(Zakaznik, CInt(Value("SELECT ID_Kontakt FROM DOKLADY WHERE ID=@ID AND ID_TypDokladu=2", ID)))
+                Assert.Equal(If(Doklad = "btnFaktura", 1, 6), CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID=@ID", ID)))
+                Assert.NotEqual("", Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", ID) & "")
+            Next
         Finally
             F.Close()
         End Try

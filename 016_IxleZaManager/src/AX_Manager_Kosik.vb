@@ -58,8 +58,8 @@ Public Class AX_Manager_Kosik
             End Try
         End If
         Using cn = Core.NETCore.Database.Connection, cm As New SqlClient.SqlCommand(
-            "INSERT INTO SKLAD_Kosik (ID_Produkt, ID_Zakaznik, ID_Uzivatel, ID_Stredisko, ID_Sklad, ID_Akce, Datum, Mnozstvi_Pozadavek, Cena_MJ_Pult, Cena_MJ, Rabat_Zakladni, Rabat_Dodatecny, IS_Deleted, ID_Stav, ID_Mena) " &
-            "SELECT ID, @Zakaznik, @Uzivatel, @Stredisko, @Sklad, @Akce, getdate(), @Mnozstvi, @Pult, @Prodejni, @Rabat, 0, 0, 1, @Mena FROM SKLAD_Produkty WHERE ID=@Produkt; SELECT SCOPE_IDENTITY()", cn)
+            "INSERT INTO SKLAD_Kosik (ID_Produkt, ID_Zakaznik, ID_Uzivatel, ID_Stredisko, ID_Sklad, ID_Akce, Datum, Mnozstvi_Pozadavek, Cena_MJ_Pult, Cena_MJ, Cena_MJ_Pult_Cizi, Cena_MJ_Cizi, Rabat_Zakladni, Rabat_Dodatecny, IS_Deleted, ID_Stav, ID_Mena) " &
+            "SELECT ID, @Zakaznik, @Uzivatel, @Stredisko, @Sklad, @Akce, getdate(), @Mnozstvi, @Pult, @Prodejni, @Pult, @Prodejni, @Rabat, 0, 0, 1, @Mena FROM SKLAD_Produkty WHERE ID=@Produkt; SELECT SCOPE_IDENTITY()", cn)
             With Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
                 cm.Parameters.AddWithValue("@Stredisko", .IDStredisko)
                 cm.Parameters.AddWithValue("@Sklad", IIf(IDSklad > 0, IDSklad, .IDSklad))

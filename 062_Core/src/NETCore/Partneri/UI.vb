@@ -56,12 +56,14 @@ Partial Public Class UI
 
     ''' <summary>
     ''' Provozovny partnera IDPartner (-1 = vsech partneru), vybrana IDSelected; s VcetneSidla je
-    ''' v seznamu i partner sam.
+    ''' v seznamu i partner sam. Neni-li IDSelected v seznamu (napr. partner sam bez VcetneSidla),
+    ''' je vybrana prvni, prazdna polozka.
     ''' </summary>
     Public Shared Sub FillListOfProvozovny(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDPartner As Integer, ByVal IDSelected As Integer, Optional ByVal VcetneSidla As Boolean = False)
         Dim cm As New SqlCommand("SELECT ID, NazevFirmy FROM SYSTEM_Kontakty WHERE (isnull(Je_Provozovna,0)=1 AND (@ID<1 OR ID_Centraly=@ID))" & If(VcetneSidla, " OR ID=@ID", "") & " ORDER BY NazevFirmy", Database.Connection)
         cm.Parameters.AddWithValue("@ID", IDPartner)
         Naplnit(Cbo, cm, IDSelected, True)
+        If Cbo.SelectedItem Is Nothing Then Cbo.SelectedIndex = 0
     End Sub
 
     ''' <summary>Stupne bonity (SYSTEM_Kontakty_CIS_Bonita).</summary>
