@@ -7,7 +7,8 @@ Imports Ixleza.Partneri
 ''' <summary>
 ''' 046 Partneri's jobs through its own screens on the SQL Server stand-in: the partner list
 ''' (KONTAKTY_SEZNAM_ALL) with the card it opens for a new partner, an edit and delete; the partner
-''' card's contacts, addresses and bank accounts; the licences (KONTAKTY_LICENCE), bonus points
+''' card's contacts, addresses and bank accounts and its order settings (Objednávky, with the order
+''' profiles); the licences (KONTAKTY_LICENCE), bonus points
 ''' (PREHLED_BONUSY), CRM meetings (KONTAKTY_CRM), supplier priority (SKLAD_PRIORITA_DODAV) and the
 ''' contact import (tool ImportKontakty).
 ''' </summary>
@@ -33,7 +34,10 @@ Public Class PartneriTests
         Value("DELETE FROM GLOBAL_Setting_User WHERE SET_ID=" & SetInsideMainWindow & " AND SET_IDUser=1")
         Const Ours = " IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%')"
         Value("DELETE FROM GLOBAL_Tasks_Licences WHERE ID_Licence IN (SELECT ID FROM GLOBAL_Tasks WHERE LIC_IDPartner" & Ours & ")")
-        For Each t In {"SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID", "SYSTEM_Kontakty_CislaUctu WHERE KontaktID", "SYSTEM_Kontakty_Settings WHERE IDPartner", "GLOBAL_Tasks WHERE LIC_IDPartner",
+        Const Profily = " IN (SELECT -ID FROM SYSTEM_Kontakty_Settings_Profiles WHERE ProfileName LIKE N'Test 046%')"
+        Value("DELETE FROM SYSTEM_Kontakty_Settings WHERE IDPartner" & Profily & "; DELETE FROM SYSTEM_Kontakty_SettingsOrder WHERE IDPartner" & Profily)
+        Value("DELETE FROM SYSTEM_Kontakty_Settings_Profiles WHERE ProfileName LIKE N'Test 046%'")
+        For Each t In {"SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID", "SYSTEM_Kontakty_CislaUctu WHERE KontaktID", "SYSTEM_Kontakty_Settings WHERE IDPartner", "SYSTEM_Kontakty_SettingsOrder WHERE IDPartner", "GLOBAL_Tasks WHERE LIC_IDPartner",
                        "SYSTEM_Kontakty_BonusPoints WHERE ID_Partner", "SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner", "SYSTEM_Kontakty_CRM_Session WHERE IDKontakt"}
             Value("DELETE FROM " & t & Ours)
         Next
@@ -232,6 +236,86 @@ Public Class PartneriTests
         Assert.Equal("obchod@karta046.cz", Sql("SELECT ObsahKontaktu FROM SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID=@P0 AND TypKontaktuID=@P1", P, Email))
         Assert.Equal("Jihlava", Sql("SELECT Mesto FROM SYSTEM_Kontakty WHERE ID_Centraly=@P0 AND Je_Provozovna=1 AND NazevFirmy=N'Test 046 Karta sklad'", P))
         Assert.Equal("0800", Sql("SELECT CisloUctu_KodBanky FROM SYSTEM_Kontakty_CislaUctu WHERE KontaktID=@P0 AND CisloUctu_Text=N'2000145399'", P))
+    End Sub
+
+    ''' <summary>The card of partner P, opened from KONTAKTY_SEZNAM_ALL of the main window with the partner's row edited.</summary>
+    Private Shared Function KartaZeSeznamu(P As Integer) As Karta_Sidlo
+        MainWindow.RunModule("KONTAKTY_SEZNAM_ALL")
+        Dim F = Application.OpenForms.OfType(Of frmPartneri).Last
+        F.Grd.Selected.Rows.Clear()
+        Rows(F.Grd, "ID", P).Single.Selected = True
+        ClickTool(Toolbar(F, "IToolbar1"), "Edit")
+        Return Application.OpenForms.OfType(Of Karta_Sidlo).Last
+    End Function
+
+    ''' <summary>
+    ''' Opens the card's order settings (button Objednávky, frmNastaveniObjednavek) with error boxes
+    ''' shown; Krok acts on it and on the windows it opens. Returns the texts of the message boxes.
+    ''' </summary>
+    Private Shared Function Objednavky(Karta As Karta_Sidlo, Krok As Action(Of Form)) As List(Of String)
+        Dim Zpravy As New List(Of String)
+        Core.[Shared].ErrorHandler.IsUiEnabled = True
+        Try
+            Dialogs(Sub() Klik(Find(Of Control)(Karta, "btnObjednavky")),
+                    Sub(d)
+                        If d.GetType.Name = "MessageBoxForm" Then
+                            Zpravy.Add(CStr(d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)))
+                            d.Close()
+                        Else
+                            Krok(d)
+                        End If
+                    End Sub)
+        Finally
+            Core.[Shared].ErrorHandler.IsUiEnabled = False
+        End Try
+        Return Zpravy
+    End Function
+
+    <Fact>
+    Public Sub KartaPartnera_IndividualOrderSettingsSavedShownAgainAndRead()
+        Dim P = NewPartner("Test 046 Objednávky")
+        Dim Karta = KartaZeSeznamu(P)
+        Assert.Empty(Objednavky(Karta, Sub(d)
+                                           Find(Of RadioButton)(d, "OptCustom").Checked = True
+                                           Find(Of Ixleza.Controls.IStandardCheckBox)(d, "chkBezne").Checked = True
+                                           Klik(Find(Of Control)(d, "btnAccept"))
+                                       End Sub))
+        Dim Znovu As Boolean() = Nothing
+        Assert.Empty(Objednavky(Karta, Sub(d)
+                                           Znovu = {Find(Of RadioButton)(d, "OptCustom").Checked, Find(Of Ixleza.Controls.IStandardCheckBox)(d, "chkBezne").Checked}
+                                           d.Close()
+                                       End Sub))
+        Assert.Equal({True, True}, Znovu)
+        Dim Konfigurace As New Core.Shared.Objednavky.CustomOrderConfiguration(P)
+        Assert.True(Konfigurace.CustomOrder)
+        Assert.True(Konfigurace.CustomOrder_BasicAllow)
+    End Sub
+
+    <Fact>
+    Public Sub KartaPartnera_ProfileSavedWithBasicOrdersIsWhatThePartnerOnItGets()
+        Dim P = NewPartner("Test 046 Profilový")
+        Dim Karta = KartaZeSeznamu(P)
+        Assert.Empty(Objednavky(Karta, Sub(d)
+                                           Select Case d.GetType.Name
+                                               Case "frmNastaveniObjednavek"
+                                                   Dim Profil = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(d, "cboProfil")
+                                                   Profil.OnEditorButtonClick(Profil.ButtonsRight("Profily"))
+                                                   Dim ID = CInt(Sql("SELECT ID FROM SYSTEM_Kontakty_Settings_Profiles WHERE ProfileName=N'Test 046 Profil'"))
+                                                   Find(Of RadioButton)(d, "optProfile").Checked = True
+                                                   Profil.SelectedIndex = Profil.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) Val(i.DataValue & "") = ID)
+                                                   Klik(Find(Of Control)(d, "btnAccept"))
+                                               Case "frmOrderConfigProfiles"
+                                                   ClickTool(Toolbar(d, "UltraToolbarsManager1"), "Add")
+                                                   d.Close()
+                                               Case "frmOrderProfile"
+                                                   Find(Of Control)(d, "txtNazevProfilu").Text = "Test 046 Profil"
+                                                   Find(Of Ixleza.Controls.IStandardCheckBox)(d, "chkBezne").Checked = True
+                                                   Klik(Find(Of Control)(d, "btnAccept"))
+                                           End Select
+                                       End Sub))
+        Dim Konfigurace As New Core.Shared.Objednavky.CustomOrderConfiguration(P)
+        Assert.True(Konfigurace.CustomOrder)
+        Assert.True(Konfigurace.CustomOrder_BasicAllow)
     End Sub
 
     <Fact>

@@ -275,192 +275,219 @@ Public Class Partner
         End Set
     End Property
 
+    ''' <summary>
+    ''' Nastaveni objednavek partnera (profilu pod zapornym ID) ve sloupci Sloupec jeho radku
+    ''' SYSTEM_Kontakty_Settings bez strediska, odkud je cte 038 CustomOrderConfiguration; Nothing,
+    ''' kdyz radek nebo hodnota chybi.
+    ''' </summary>
+    Private Shared Function HodnotaObjednavek(ByVal ID As Integer, ByVal Sloupec As String) As Object
+        Return Database.Hodnota("SELECT " & Sloupec & " FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@ID AND isnull(IDStredisko,-1)=-1", "@ID", ID)
+    End Function
+
+    Private Shared Function CisloObjednavek(ByVal ID As Integer, ByVal Sloupec As String) As Integer
+        Return CInt(Val(HodnotaObjednavek(ID, Sloupec) & ""))
+    End Function
+
+    ''' <summary>Zapise nastaveni objednavek do radku partnera; kdyz jeste neni, zalozi jej (stredisko -1).</summary>
+    Private Shared Sub NastavitObjednavky(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
+        If Database.Execute("UPDATE SYSTEM_Kontakty_Settings SET " & Sloupec & "=@Value WHERE IDPartner=@ID AND isnull(IDStredisko,-1)=-1", "@Value", Value, "@ID", ID) = 0 Then
+            Database.Execute("INSERT INTO SYSTEM_Kontakty_Settings (IDPartner, IDStredisko, " & Sloupec & ") VALUES (@ID, -1, @Value)", "@ID", ID, "@Value", Value)
+        End If
+    End Sub
+
+    ''' <summary>Priznak zapsany jako 1/0.</summary>
+    Private Shared Sub NastavitObjednavky(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Boolean)
+        NastavitObjednavky(ID, Sloupec, If(Value, 1, 0))
+    End Sub
+
     Public Shared Property CustomOrderOption(ByVal ID As Integer) As CustomOrderTypes
         Get
-            Return CType(Cislo(ID, "CustomOrderOption"), CustomOrderTypes)
+            Return CType(CisloObjednavek(ID, "OrderCustom"), CustomOrderTypes)
         End Get
         Set(ByVal Value As CustomOrderTypes)
-            Nastavit(ID, "CustomOrderOption", CInt(Value))
+            NastavitObjednavky(ID, "OrderCustom", CInt(Value))
         End Set
     End Property
 
     Public Shared Property CustomOrderProfileID(ByVal ID As Integer) As Integer
         Get
-            Return Cislo(ID, "CustomOrderProfileID")
+            Dim v As Object = HodnotaObjednavek(ID, "OrderCustom_IDProfile")
+            If v Is Nothing Then Return -1
+            Return CInt(v)
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "CustomOrderProfileID", Value)
+            NastavitObjednavky(ID, "OrderCustom_IDProfile", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_BasicAllow(ByVal ID As Integer) As Boolean
         Get
-            Return Priznak(ID, "CustomOrder_BasicAllow")
+            Return CisloObjednavek(ID, "OrderCustom_Basic") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_BasicAllow", Value)
+            NastavitObjednavky(ID, "OrderCustom_Basic", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_BasicIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return Cislo(ID, "CustomOrder_BasicIDAlternativeStock")
+            Return CisloObjednavek(ID, "OrderCustom_Basic_IDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "CustomOrder_BasicIDAlternativeStock", Value)
+            NastavitObjednavky(ID, "OrderCustom_Basic_IDAlternativeStock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_BasicIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return Cislo(ID, "CustomOrder_BasicIDTransport")
+            Return CisloObjednavek(ID, "OrderCustom_Basic_IDTransport")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "CustomOrder_BasicIDTransport", Value)
+            NastavitObjednavky(ID, "OrderCustom_Basic_IDTransport", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_BasicTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return Priznak(ID, "CustomOrder_BasicTakeBO")
+            Return CisloObjednavek(ID, "OrderCustom_Basic_TakeBO") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_BasicTakeBO", Value)
+            NastavitObjednavky(ID, "OrderCustom_Basic_TakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_IntradayAllow(ByVal ID As Integer) As Boolean
         Get
-            Return Priznak(ID, "CustomOrder_IntradayAllow")
+            Return CisloObjednavek(ID, "OrderCustom_Intraday") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_IntradayAllow", Value)
+            NastavitObjednavky(ID, "OrderCustom_Intraday", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_IntradayIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return Cislo(ID, "CustomOrder_IntradayIDAlternativeStock")
+            Return CisloObjednavek(ID, "OrderCustom_Intraday_IDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "CustomOrder_IntradayIDAlternativeStock", Value)
+            NastavitObjednavky(ID, "OrderCustom_Intraday_IDAlternativeStock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_IntradayIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return Cislo(ID, "CustomOrder_IntradayIDTransport")
+            Return CisloObjednavek(ID, "OrderCustom_Intraday_IDTransport")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "CustomOrder_IntradayIDTransport", Value)
+            NastavitObjednavky(ID, "OrderCustom_Intraday_IDTransport", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_IntradayTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return Priznak(ID, "CustomOrder_IntradayTakeBO")
+            Return CisloObjednavek(ID, "OrderCustom_Intraday_TakeBO") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_IntradayTakeBO", Value)
+            NastavitObjednavky(ID, "OrderCustom_Intraday_TakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_PersonalFastAllow(ByVal ID As Integer) As Boolean
         Get
-            Return Priznak(ID, "CustomOrder_PersonalFastAllow")
+            Return CisloObjednavek(ID, "OrderCustom_PersonalFast") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_PersonalFastAllow", Value)
+            NastavitObjednavky(ID, "OrderCustom_PersonalFast", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_PersonalFastIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return Cislo(ID, "CustomOrder_PersonalFastIDAlternativeStock")
+            Return CisloObjednavek(ID, "OrderCustom_PersonalFast_IDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "CustomOrder_PersonalFastIDAlternativeStock", Value)
+            NastavitObjednavky(ID, "OrderCustom_PersonalFast_IDAlternativeStock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_PersonalFastTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return Priznak(ID, "CustomOrder_PersonalFastTakeBO")
+            Return CisloObjednavek(ID, "OrderCustom_PersonalFast_TakeBO") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_PersonalFastTakeBO", Value)
+            NastavitObjednavky(ID, "OrderCustom_PersonalFast_TakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockAllow(ByVal ID As Integer) As Boolean
         Get
-            Return Priznak(ID, "CustomOrder_StockAllow")
+            Return CisloObjednavek(ID, "OrderCustom_Stock") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_StockAllow", Value)
+            NastavitObjednavky(ID, "OrderCustom_Stock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return Cislo(ID, "CustomOrder_StockIDAlternativeStock")
+            Return CisloObjednavek(ID, "OrderCustom_Stock_IDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "CustomOrder_StockIDAlternativeStock", Value)
+            NastavitObjednavky(ID, "OrderCustom_Stock_IDAlternativeStock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return Cislo(ID, "CustomOrder_StockIDTransport")
+            Return CisloObjednavek(ID, "OrderCustom_Stock_IDTransport")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "CustomOrder_StockIDTransport", Value)
+            NastavitObjednavky(ID, "OrderCustom_Stock_IDTransport", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return Priznak(ID, "CustomOrder_StockTakeBO")
+            Return CisloObjednavek(ID, "OrderCustom_Stock_TakeBO") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_StockTakeBO", Value)
+            NastavitObjednavky(ID, "OrderCustom_Stock_TakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockProducentAllow(ByVal ID As Integer) As Boolean
         Get
-            Return Priznak(ID, "CustomOrder_StockProducentAllow")
+            Return CisloObjednavek(ID, "OrderCustom_StockProducent") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_StockProducentAllow", Value)
+            NastavitObjednavky(ID, "OrderCustom_StockProducent", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockProducentIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return Cislo(ID, "CustomOrder_StockProducentIDAlternativeStock")
+            Return CisloObjednavek(ID, "OrderCustom_StockProducent_IDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "CustomOrder_StockProducentIDAlternativeStock", Value)
+            NastavitObjednavky(ID, "OrderCustom_StockProducent_IDAlternativeStock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockProducentIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return Cislo(ID, "CustomOrder_StockProducentIDTransport")
+            Return CisloObjednavek(ID, "OrderCustom_StockProducent_IDTransport")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "CustomOrder_StockProducentIDTransport", Value)
+            NastavitObjednavky(ID, "OrderCustom_StockProducent_IDTransport", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockProducentTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return Priznak(ID, "CustomOrder_StockProducentTakeBO")
+            Return CisloObjednavek(ID, "OrderCustom_StockProducent_TakeBO") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            Nastavit(ID, "CustomOrder_StockProducentTakeBO", Value)
+            NastavitObjednavky(ID, "OrderCustom_StockProducent_TakeBO", Value)
         End Set
     End Property
 
@@ -721,7 +748,7 @@ Public Class Partner
         forbidden = 0
     End Enum
 
-    ''' <summary>Rezim objednavek partnera (SYSTEM_Kontakty.CustomOrderOption).</summary>
+    ''' <summary>Rezim objednavek partnera (SYSTEM_Kontakty_Settings.OrderCustom).</summary>
     Public Enum CustomOrderTypes
         Standard = 0
         Individual = 1
