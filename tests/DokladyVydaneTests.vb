@@ -263,6 +263,14 @@ Public Class DokladyVydaneTests
         Return Predpona & (CInt(Value("SELECT Posledni FROM DOKLADY_CiselneRady WHERE DruhDokladu=@ID", Druh)) + Dalsich).ToString.PadLeft(6, "0"c)
     End Function
 
+    ''' <summary>Add's dialog (frmAddDoklad): the customer found by name, then OK.</summary>
+    Private Shared Sub Odberatel(Dlg As Form)
+        Dim Hledat = Find(Of Control)(Find(Of Ixleza.Partneri.ctlPartner)(Dlg, "AX_Zakaznik1"), "TxtHledatFirmu")
+        Hledat.Text = "Odběratel seznam 052"
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Hledat, {New KeyEventArgs(Keys.Enter)})
+        Find(Of Button)(Dlg, "BtnOK").PerformClick()
+    End Sub
+
     ''' <summary>
     ''' Add of the list as the main window opens it: the customer found by name and OK make an
     ''' invoice each time; the two get consecutive numbers of the invoice series, which the invoice
@@ -277,12 +285,7 @@ Public Class DokladyVydaneTests
         Using F = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
             For i = 1 To 2
                 Dialogy(Sub() Nastroj(F, "Add"),
-                        Sub(Dlg)
-                            Dim Hledat = Find(Of Control)(Find(Of Ixleza.Partneri.ctlPartner)(Dlg, "AX_Zakaznik1"), "TxtHledatFirmu")
-                            Hledat.Text = "Odběratel seznam 052"
-                            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Hledat, {New KeyEventArgs(Keys.Enter)})
-                            Find(Of Button)(Dlg, "BtnOK").PerformClick()
-                        End Sub,
+                        AddressOf Odberatel,
                         Sub(Editor)
                             Cisla.Add(Find(Of Control)(Editor, "LblCislo").Text)
                             Find(Of Button)(Editor, "BtnStorno").PerformClick()
@@ -293,6 +296,33 @@ Public Class DokladyVydaneTests
             For Each c In Ocekavane
                 Assert.Equal(Partner, CInt(Value("SELECT ID_Kontakt FROM DOKLADY WHERE ID=@ID", CInt(Najit(F, c).Cells("ID").Value))))
             Next
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Add for a customer with an address, IČ, DIČ and country: the new invoice's editor shows them in
+    ''' its customer panel, the list its name in the firm column; the recipient's address is written too.
+    ''' </summary>
+    <Fact>
+    Public Sub Add_WritesTheCustomersDetailsOnTheInvoice()
+        Value("UPDATE SYSTEM_Kontakty SET Ulice=N'Průmyslová 12', Mesto=N'Kolín', PSC=N'28002', ICO=N'70112233', DIC=N'CZ70112233', Stat=5 WHERE ID=@ID", Partner)
+        Dim Panel As String() = Nothing, Cislo As String = Nothing
+        MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
+        Application.DoEvents()
+        Using F = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
+            Dialogy(Sub() Nastroj(F, "Add"),
+                    AddressOf Odberatel,
+                    Sub(Editor)
+                        Dim Odb = Find(Of IxleZa.Vydej.ctlOdberatel)(Editor, "CtlOdberatel1")
+                        Panel = {"txtNazev", "txtAdresa", "txtMesto", "txtPSC", "txtICO", "txtDIC", "txtStat"}.Select(Function(n) Find(Of Control)(Odb, n).Text).ToArray
+                        Cislo = Find(Of Control)(Editor, "LblCislo").Text
+                        Find(Of Button)(Editor, "BtnStorno").PerformClick()
+                    End Sub)
+            Assert.Equal({"Odběratel seznam 052", "Průmyslová 12", "Kolín", "28002", "70112233", "CZ70112233", "Česká republika"}, Panel)
+            Nastroj(F, "Aktualizovat")
+            Dim R = Najit(F, Cislo)
+            Assert.Equal("Odběratel seznam 052", CStr(R.Cells("Nazev_Firmy").Value))
+            Assert.Equal("Kolín", CStr(Value("SELECT Adresa_PRJ_Mesto FROM DOKLADY WHERE ID=@ID", CInt(R.Cells("ID").Value))))
         End Using
     End Sub
 

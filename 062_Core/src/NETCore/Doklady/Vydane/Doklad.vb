@@ -32,20 +32,20 @@ Public Class Doklad
     ''' <summary>Udaje odberatele IDPartner (SYSTEM_Kontakty) do dokladu ID.</summary>
     Public Shared Sub ImportInfoOdberatel(ByVal ID As Integer, ByVal IDPartner As Integer, ByVal IDMena As Integer)
         With Partneri.Partner.PartnerInfo(IDPartner, IDMena)
-            Zapsat(ID, "ODB", .NazevFirmy, .Adresa_Ulice, .Adresa_Mesto, .Adesa_PSC, .nums_ICO, Nothing)
+            Zapsat(ID, "ODB", .NazevFirmy, .Adresa_Ulice, .Adresa_Mesto, .Adesa_PSC, .nums_ICO, .nums_DIC, .Adresa_Stat)
         End With
     End Sub
 
     ''' <summary>Udaje prijemce IDPartner (SYSTEM_Kontakty) do dokladu ID.</summary>
     Public Shared Sub ImportInfoPrijemce(ByVal ID As Integer, ByVal IDPartner As Integer, ByVal IDMena As Integer)
         With Partneri.Partner.PartnerInfo(IDPartner, IDMena)
-            Zapsat(ID, "PRJ", .NazevFirmy, .Adresa_Ulice, .Adresa_Mesto, .Adesa_PSC, Nothing, Nothing)
+            Zapsat(ID, "PRJ", .NazevFirmy, .Adresa_Ulice, .Adresa_Mesto, .Adesa_PSC, Nothing, Nothing, .Adresa_Stat)
         End With
     End Sub
 
     ''' <summary>Adresa strany Strana (DOD, ODB, PRJ) do sloupcu Adresa_Strana_*; Nothing se nezapisuje.</summary>
-    Private Shared Sub Zapsat(ByVal ID As Integer, ByVal Strana As String, ByVal Nazev As String, ByVal Ulice As String, ByVal Mesto As String, ByVal PSC As String, ByVal ICO As String, ByVal DIC As String)
-        Dim Hodnoty As New Dictionary(Of String, String) From {{"Nazev", Nazev}, {"Ulice", Ulice}, {"Mesto", Mesto}, {"PSC", PSC}, {"ICO", ICO}, {"DIC", DIC}}
+    Private Shared Sub Zapsat(ByVal ID As Integer, ByVal Strana As String, ByVal Nazev As String, ByVal Ulice As String, ByVal Mesto As String, ByVal PSC As String, ByVal ICO As String, ByVal DIC As String, Optional ByVal Stat As String = Nothing)
+        Dim Hodnoty As New Dictionary(Of String, String) From {{"Nazev", Nazev}, {"Ulice", Ulice}, {"Mesto", Mesto}, {"PSC", PSC}, {"ICO", ICO}, {"DIC", DIC}, {"Stat", Stat}}
         Using cn As SqlConnection = Database.Connection
             Dim cm As New SqlCommand("", cn)
             Dim Sloupce As New List(Of String)
@@ -75,7 +75,7 @@ Public Class Doklad
 
     ''' <summary>
     ''' Zalozi vydany doklad (DOKLADY, typ vydane) druhu a partnera dle Options, na stredisku a sklade
-    ''' relace; vraci jeho ID.
+    ''' relace, s udaji odberatele a prijemce; vraci jeho ID.
     ''' </summary>
     Public Shared Function Create(ByVal Options As CreateOptions) As Integer
         Dim Session = If(Options.CSI, CurrentConnection.mdCurrent.GetCurrentSessionInfo)
@@ -95,6 +95,8 @@ Public Class Doklad
             Dim NoveID As Integer = CInt(cm.ExecuteScalar)
             ZalozitCustomInfo(NoveID)
             ZapsatSloupec(NoveID, "Cislo_Dokladu", If(Options.CisloDokladu <> "", Options.CisloDokladu, NoveCislo(Session, NoveID)))
+            If Options.IDPartner > 0 Then ImportInfoOdberatel(NoveID, Options.IDPartner, IDMenaCizi(NoveID))
+            If Options.IDPrijemce > 0 Then ImportInfoPrijemce(NoveID, Options.IDPrijemce, IDMenaCizi(NoveID))
             Return NoveID
         Finally
             Database.Close(cm)
