@@ -124,4 +124,33 @@ Public Class DashboardTests
             Assert.Equal(2, CInt(Klesajici.Cells("IDChangeType").Value))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub MAIN_DASHBOARD_PartnersEventsListThisMonthsBirthday()
+        Dim IDKontakt = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (N'Test 025 Události'); SELECT SCOPE_IDENTITY()"))
+        Dim IDOsoba = CInt(Value("INSERT INTO SYSTEM_Kontakty_Osoby (ID_Kontakt, Jmeno, Prijmeni, DatumNarozeni) VALUES (@ID, N'Jana', N'Nováková', dateadd(year, -30, getdate())); SELECT SCOPE_IDENTITY()", IDKontakt))
+        Dim Zpravy As New List(Of String), Grd As UltraGrid = Nothing
+        Core.[Shared].ErrorHandler.IsUiEnabled = True
+        Try
+            Using Tick As New Timer With {.Interval = 100}
+                AddHandler Tick.Tick, Sub()
+                                          For Each m In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.GetType.Name = "MessageBoxForm").ToList()
+                                              Zpravy.Add(CStr(m.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(m))) : m.Close()
+                                          Next
+                                      End Sub
+                Tick.Start()
+                Using F = OpenTile("CRM_Partners_Events", Grd)
+                    Dim Osoba = Grd.Rows.First(Function(r) CInt(r.Cells("ID").Value) = IDOsoba)
+                    Assert.Equal("1.Tento měsíc", Osoba.Cells("Udalost").Value)
+                    Assert.Equal(1, CInt(Osoba.Cells("IDUdalost").Value))
+                    Assert.Equal("Jana Nováková", Trim(Osoba.Cells("JmenoOsoby").Value))
+                End Using
+            End Using
+        Finally
+            Core.[Shared].ErrorHandler.IsUiEnabled = False
+            Value("DELETE FROM SYSTEM_Kontakty_Osoby WHERE ID=@ID", IDOsoba)
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", IDKontakt)
+        End Try
+        Assert.Empty(Zpravy)
+    End Sub
 End Class

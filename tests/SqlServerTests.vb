@@ -47,6 +47,17 @@ Public Class SqlServerTests
     End Sub
 
     <Fact>
+    Public Sub CaseWithTextElse_ConvertsItOnlyWhenReached()
+        Dim cm As New SqlCommand("SELECT CASE WHEN 1 = 1 THEN 2 ELSE '?' END", Database.Connection)
+        Assert.Equal(2, cm.ExecuteScalar())
+        cm.CommandText = "SELECT CASE WHEN 1 = 0 THEN 2 ELSE '?' END"
+        Dim ex = Assert.Throws(Of SqlException)(Function() cm.ExecuteScalar())
+        Database.Close(cm)
+        Assert.Equal(245, ex.Number)
+        Assert.Equal("Conversion failed when converting the varchar value '?' to data type int.", ex.Errors(0).Message)
+    End Sub
+
+    <Fact>
     Public Sub RolledBackTransaction_LeavesNoRow()
         Dim cn = Database.Connection
         Dim tr = cn.BeginTransaction(IsolationLevel.ReadCommitted)

@@ -197,3 +197,11 @@ CREATE FUNCTION dbo.ixl_isnull_empty(boolean) RETURNS boolean LANGUAGE sql IMMUT
 CREATE FUNCTION dbo.ixl_isnull_empty(timestamp) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, ''1900-01-01'')';
 -- isnull(x, '') = '': x's value (or '' converted to x's type when null) equals '' converted to that type
 CREATE FUNCTION dbo.ixl_isempty(anyelement) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT dbo.ixl_isnull_empty($1) IS NOT DISTINCT FROM dbo.ixl_isnull_empty(CASE WHEN false THEN $1 END)';
+-- a CASE's text literal branch (ELSE '?'), converted to the type of the CASE's other branches (t) only when
+-- reached, as on SQL Server; volatile, so that planning does not convert it
+CREATE FUNCTION dbo.ixl_conv(v text, t anyelement) RETURNS anyelement LANGUAGE plpgsql VOLATILE AS $$
+DECLARE r ALIAS FOR $0;
+BEGIN r := v; RETURN r;
+EXCEPTION WHEN invalid_text_representation THEN
+  RAISE EXCEPTION 'Conversion failed when converting the varchar value ''%'' to data type %.', v, replace(pg_typeof(t)::text, 'integer', 'int') USING ERRCODE = '22018';
+END $$;

@@ -25,6 +25,8 @@ Public Class Rewriter
     Private ReadOnly Ctx As IRewriteContext
     Private ReadOnly Res As New Rewritten
     Private Ddl As Boolean
+    ' Text literals that are a CASE's branch, with the CASE's other branches (see MarkCaseLiterals).
+    Private ReadOnly Deferred As New Dictionary(Of Integer, List(Of Integer()))
 
     Private Shared ReadOnly Hints As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "NOLOCK", "READUNCOMMITTED", "ROWLOCK", "UPDLOCK", "HOLDLOCK", "NOWAIT", "READPAST", "TABLOCK", "TABLOCKX",
@@ -392,6 +394,31 @@ Public Class Rewriter
 #End Region
 
 #Region "Expressions"
+    ''' <summary>
+    ''' SQL Server gives a CASE the type of its branches and converts a text literal branch only
+    ''' when it is reached; PostgreSQL converts it while planning. The CASE at i's text literals
+    ''' that are no number are marked to be converted when reached, where another branch is no literal.
+    ''' </summary>
+    Private Sub MarkCaseLiterals(i As Integer)
+        Dim branches As New List(Of Integer())
+        Dim d = 0, s = -1
+        For k = i + 1 To Tl.Count - 1
+            Dim t = Tl(k)
+            If (t.Kind = TokKind.Op AndAlso t.Text = "(") OrElse t.Is_("CASE") Then d += 1
+            If (t.Kind = TokKind.Op AndAlso t.Text = ")") OrElse (t.Is_("END") AndAlso d > 0) Then d -= 1 : Continue For
+            If d > 0 OrElse t.Kind <> TokKind.Word Then Continue For
+            If t.Is_("WHEN", "ELSE", "END") AndAlso s >= 0 Then branches.Add({s, k}) : s = -1
+            If t.Is_("THEN", "ELSE") Then s = k + 1
+            If t.Is_("END") Then Exit For
+        Next
+        Dim lit = Function(r As Integer()) r(1) - r(0) = 1 AndAlso (Tl(r(0)).Kind = TokKind.Str OrElse Tl(r(0)).Is_("NULL"))
+        Dim others = branches.Where(Function(r) Not lit(r)).ToList()
+        If others.Count = 0 Then Return
+        For Each r In branches
+            If lit(r) AndAlso Tl(r(0)).Kind = TokKind.Str AndAlso Not Regex.IsMatch(Tl(r(0)).Value, "^\s*[-+]?[0-9]*\.?[0-9]+\s*$") Then Deferred(r(0)) = others
+        Next
+    End Sub
+
     ''' <summary>Rewrites tokens [a, b).</summary>
     Public Function Range(a As Integer, b As Integer) As String
         Dim sb As New StringBuilder
@@ -427,6 +454,9 @@ Public Class Rewriter
                 Case TokKind.Str
                     If prev IsNot Nothing AndAlso prev.Is_("AS") AndAlso prev.Kind = TokKind.Word Then
                         emit(Ident(t.Value, True))
+                    ElseIf Deferred.ContainsKey(i) Then
+                        ' converted to the type of the other branches when reached
+                        emit("dbo.ixl_conv('" & t.Value.Replace("'", "''") & "', case" & String.Concat(Deferred(i).Select(Function(r) " when false then " & Range(r(0), r(1)))) & " end)")
                     Else
                         emit("'" & t.Value.Replace("'", "''") & "'")
                     End If
@@ -495,6 +525,8 @@ Public Class Rewriter
                         End If
                     ElseIf up.StartsWith("#") Then
                         emit(Ident(t.Text, True))
+                    ElseIf up = "CASE" Then
+                        MarkCaseLiterals(i) : emit("case")
                     ElseIf Ddl AndAlso (up = "CLUSTERED" OrElse up = "NONCLUSTERED" OrElse ((up = "ASC" OrElse up = "DESC") AndAlso depth > 0)) Then
                     ElseIf Ddl AndAlso up = "ON" AndAlso String.Equals(Tok(i + 1).Value, "PRIMARY", StringComparison.OrdinalIgnoreCase) AndAlso Tok(i + 2).Text <> "(" Then
                         i += 2 : Continue While

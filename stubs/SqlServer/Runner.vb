@@ -470,6 +470,7 @@ Public Class Runner
             Case "22012" : Return 8134
             Case "40P01" : Return 1205
             Case "22001" : Return 8152
+            Case "22018" : Return 245
             Case Else : Return 50000
         End Select
     End Function
