@@ -46,12 +46,12 @@ Public Class DokladyVydaneTests
         Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", Report)
     End Sub
 
-    ''' <summary>An invoice of the partner numbered Cislo, two goods items (2 x 100 and 1 x 50), its total recalculated.</summary>
-    Private Function Faktura(Cislo As String) As Integer
+    ''' <summary>An invoice of the partner numbered Cislo, two goods items (2 x 100 and 1 x 50), or of Produkt 2 x 150, its total recalculated.</summary>
+    Private Function Faktura(Cislo As String, Optional Produkt As Integer = -1) As Integer
         Dim ID = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.IDPartner = Partner, .IDPrijemce = Partner})
         Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
-        For Each p In {(2.0, 100.0), (1.0, 50.0)}
-            Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(Session, ID, -1, -1, -1, p.Item1, "", 0, p.Item2, p.Item2, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+        For Each p In If(Produkt > 0, {(2.0, 150.0)}, {(2.0, 100.0), (1.0, 50.0)})
+            Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(Session, ID, Produkt, -1, -1, p.Item1, "", 0, p.Item2, p.Item2, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
         Next
         Core.NETCore.Doklady.Vydane.Doklad.PrepocetDokladu(ID)
         Value("UPDATE DOKLADY SET Cislo_Dokladu=N'" & Cislo & "', Adresa_ODB_Nazev=N'Odběratel seznam 052' WHERE ID=@ID", ID)
@@ -313,31 +313,41 @@ Public Class DokladyVydaneTests
     End Sub
 
     ''' <summary>
-    ''' The credit note that CreateDobropis makes opens from the list (double-click) in its editor
-    ''' without an error box, in the accounting month and year of its date.
+    ''' The credit note that CreateDobropis makes of an invoice of 2 x 150 at the 21 % of its product's
+    ''' group (363) opens from the list (double-click) in its editor without an error box, in the
+    ''' accounting month and year of its date, with the invoice's VAT negated: -363 in the list and the
+    ''' editor's amounts panel, one 21 % row of -300 and -63.
     ''' </summary>
     <Fact>
-    Public Sub CreateDobropis_TheCreditNoteOpensInItsPeriod()
-        Dim ID = Faktura("T052E-12")
-        Dim Obdobi As String = Nothing
+    Public Sub CreateDobropis_TheCreditNoteOpensInItsPeriodWithTheInvoicesVAT()
+        Dim Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_SazbaDPH) VALUES (1, N'T052E-DPH', 1) SELECT SCOPE_IDENTITY()"))
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, @ID, N'T052E-DPH') SELECT SCOPE_IDENTITY()", Skupina))
+        Dim ID = Faktura("T052E-12", Produkt)
+        Dim Obdobi As String = Nothing, Rozpis As String = Nothing
+        Assert.Equal(363.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
         MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
         Application.DoEvents()
         Using F = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
             Najit(F, "T052E-12")
             Nastroj(F, "CreateDobropis")
             Dim R = Najit(F, CStr(Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID_OriginDocument=@ID AND ID_DruhDokladu=8", ID)))
+            Assert.Equal(-363.0, CDbl(R.Cells("Castka").Value))
             Core.[Shared].ErrorHandler.IsUiEnabled = True
             Try
                 Dialogy(Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Core.IxleZaGrid)(F, "Grd"), {New DataGridViewCellEventArgs(0, R.Index)}),
                         Sub(Editor)
                             Obdobi = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Editor, "CboMesic").Value & "/" & Find(Of Ixleza.Controls.INumericEditor)(Editor, "nm_Rok").Value
+                            Dim P = Find(Of IxleZa.Vydej.Rozpis_DPH)(Editor, "Rozpis_DPH1")
+                            Rozpis = Replace(Find(Of Control)(P, "nm_Castka_kUhrade").Text, " ", "") & String.Concat(Find(Of Core.IxleZaGrid)(P, "Grd").Rows.Cast(Of UltraGridRow).Select(Function(x) " | " & String.Join(" ", {"Sazba", "Zaklad", "Dan"}.Select(Function(c) CDbl(x.Cells(c).Value)))))
                             Klik(Find(Of Control)(Editor, "BtnStorno"))
                         End Sub)
             Finally
                 Core.[Shared].ErrorHandler.IsUiEnabled = False
             End Try
         End Using
+        Value("DELETE FROM SKLAD_Produkty WHERE ID IN (@ID, " & Skupina & ")", Produkt)
         Assert.Empty(Shown)
         Assert.Equal(Now.Month & "/" & Now.Year, Obdobi)
+        Assert.Equal("-363,00 | 21 -300 -63", Rozpis)
     End Sub
 End Class

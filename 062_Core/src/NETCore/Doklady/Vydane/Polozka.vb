@@ -77,7 +77,8 @@ Public Class Polozka
 
     ''' <summary>
     ''' Zalozi polozku dokladu IDDoklad v jeho mene (CenaCizi pred slevou, CenaCiziPoSleve po ni,
-    ''' CenaSkladova skladova); Negate ji zapise zaporne (dobropis). Vraci ID polozky.
+    ''' CenaSkladova skladova); Negate ji zapise zaporne (dobropis). Se SDPH nese sazbu DPH puvodni
+    ''' polozky IDOriginItem, jinak skupiny produktu, a DPH z ceny po sleve; bez SDPH sazbu 0. Vraci ID polozky.
     ''' </summary>
     Public Shared Function CreateItemOtherCurrency(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal IDProdukt As Integer, ByVal IDSkladKarta As Integer, ByVal IDMJ As Integer,
                                                    ByVal Mnozstvi As Double, ByVal Poznamka As String, ByVal CenaSkladova As Double, ByVal CenaCiziPoSleve As Double, ByVal CenaCizi As Double, ByVal IDMena As Integer,
@@ -85,12 +86,15 @@ Public Class Polozka
                                                    ByVal IDPripad As Integer, ByVal IDObjednavkaPolozka As Integer, ByVal IDProdejce As Integer, ByVal IDParentItem As Integer, ByVal Negate As Boolean,
                                                    ByVal IDReklamace As Integer, ByVal IDOriginItem As Integer, ByVal IDVratka As Integer, ByVal IDVratkaPolozka As Integer, ByVal IDPozice As Integer) As Integer
         Dim M As Double = If(Negate, -Math.Abs(Mnozstvi), Mnozstvi)
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem, ID_Vratka, ID_VratkaPolozka) " &
-                                 "VALUES (@Doklad, 1, @Produkt, @Karta, @MJ, @M, @Sklad, @Cena, @PoSleve, @Celkem, @Sleva, @Poznamka, @Prodejce, @Reklamace, @Origin, @Vratka, @VratkaPolozka) SELECT SCOPE_IDENTITY()", Database.Connection)
+        Dim S As New Accounting.VAT.SazbaDPH With {.IDSazba = -1}
+        If SDPH Then S = If(IDOriginItem > 0, New Accounting.VAT.SazbaDPH With {.IDSazba = Cislo("ID_DPH", IDOriginItem), .Sazba = Castka("DPHSazba", IDOriginItem)}, Produkty.Skupina.DPHSazba(Produkty.Produkt.IDSkupina(IDProdukt), -1))
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem, ID_Vratka, ID_VratkaPolozka, " &
+                                 "Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, Cena_Celkem_PoSleve_Cizi, DPHSazba, ID_DPH, Cena_MJ_DPH, Cena_Celkem_DPH, Cena_Celkem_DPH_Cizi) " &
+                                 "VALUES (@Doklad, 1, @Produkt, @Karta, @MJ, @M, @Sklad, @Cena, @PoSleve, @Celkem, @Sleva, @Poznamka, @Prodejce, @Reklamace, @Origin, @Vratka, @VratkaPolozka, @Cena, @PoSleve, @Celkem, @Sazba, @IDSazba, @DPH, @DPHCelkem, @DPHCelkem) SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
             Dim p() As Object = {"@Doklad", IDDoklad, "@Produkt", IDProdukt, "@Karta", IDSkladKarta, "@MJ", IDMJ, "@M", M, "@Sklad", CenaSkladova, "@Cena", CenaCizi, "@PoSleve", CenaCiziPoSleve,
                                  "@Celkem", M * CenaCiziPoSleve, "@Sleva", SlevaProcenta, "@Poznamka", Poznamka & "", "@Prodejce", IDProdejce, "@Reklamace", IDReklamace, "@Origin", IDOriginItem,
-                                 "@Vratka", IDVratka, "@VratkaPolozka", IDVratkaPolozka}
+                                 "@Vratka", IDVratka, "@VratkaPolozka", IDVratkaPolozka, "@Sazba", S.Sazba, "@IDSazba", S.IDSazba, "@DPH", CenaCiziPoSleve * S.Sazba / 100, "@DPHCelkem", M * CenaCiziPoSleve * S.Sazba / 100}
             For i As Integer = 0 To p.Length - 1 Step 2
                 cm.Parameters.AddWithValue(CStr(p(i)), p(i + 1))
             Next
@@ -102,13 +106,16 @@ Public Class Polozka
 
     ''' <summary>
     ''' Zkopiruje polozku IDPolozka (v mnozstvi Mnozstvi, Negate zaporne) na vydejku IDVydejka pro
-    ''' doklad IDDoklad, s odkazem na reklamaci IDReklamace a puvodni polozku. Vraci ID nove polozky.
+    ''' doklad IDDoklad, s odkazem na reklamaci IDReklamace a puvodni polozku, se sazbou DPH a DPH
+    ''' puvodni polozky (i v cizi mene). Vraci ID nove polozky.
     ''' </summary>
     Public Shared Function CopyItemOut(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDPolozka As Integer, ByVal IDDoklad As Integer, ByVal Negate As Boolean, ByVal IDVydejka As Integer,
                                        ByVal Zpracovat As Boolean, ByVal SlevaProcenta As Double, ByVal IDProdejce As Integer, ByVal IDReklamace As Integer, ByVal Mnozstvi As Double) As Integer
         Dim M As Double = If(Negate, -Math.Abs(Mnozstvi), Mnozstvi)
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Prijemka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem) " &
-                                 "SELECT @Doklad, @Vydejka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, @M, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, @M * Cena_MJ_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, @Reklamace, ID " &
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Prijemka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem, " &
+                                 "Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, Cena_Celkem_PoSleve_Cizi, DPHSazba, ID_DPH, Cena_MJ_DPH, Cena_Celkem_DPH, Cena_Celkem_DPH_Cizi) " &
+                                 "SELECT @Doklad, @Vydejka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, @M, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, @M * Cena_MJ_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, @Reklamace, ID, " &
+                                 "Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, @M * Cena_MJ_PoSleve_Cizi, DPHSazba, ID_DPH, Cena_MJ_DPH, @M * Cena_MJ_DPH, @M * Cena_MJ_PoSleve_Cizi * DPHSazba / 100 " &
                                  "FROM DOKLADY_Polozky WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@Doklad", IDDoklad)
