@@ -67,7 +67,8 @@ ALTER TABLE OBJEDNAVKY_Polozky ADD
 GO
 
 ALTER TABLE DOKLADY_Polozky ADD
-    ID_PolozkaZdroj int NULL
+    ID_PolozkaZdroj int NULL,
+    ID_Vyrobek int NULL
 GO
 
 CREATE TABLE AUTOMAT_Polozky_Dopravy (

@@ -172,14 +172,15 @@ Public Class ManagerTests
     ''' its own), a product from stock put in the basket at its price, the basket closed in
     ''' frmFinishBasket with Faktura: a numbered issued invoice for the customer holds that item and
     ''' the basket row is closed (state 2), with no error box; the next row closed with Paragon makes
-    ''' a receipt the same way.
+    ''' a receipt the same way. Each document's item carries the 21 % VAT of the product's group, its
+    ''' amount includes it and it has the customer's payment method (issue 59).
     ''' </summary>
     <Fact>
     Public Sub ContactCentreSellsTheBasketOnAnInvoiceAndAReceipt()
-        Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016S')")
+        Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_SazbaDPH) VALUES (1, N'TEST016S', (SELECT min(ID) FROM GLOBAL_DPH_Sazby WHERE Hodnota=21))")
         Dim Produkt = Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, " & Skupina & ", N'TEST016T')")
         Value("INSERT INTO SKLAD_Karty (ID_Produkt, ID_Sklad, MJ_FIFO, FIFO_Cena) VALUES (@ID, " & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & ", 10, 50)", Produkt)
-        Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel, ID_Mena) VALUES (N'Test 016 D', 0, 1, " & Core.NETCore.WorldRegions.Currency.Currency.ID & ")")
+        Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel, ID_Mena, VychoziFormaUhrady) VALUES (N'Test 016 D', 0, 1, " & Core.NETCore.WorldRegions.Currency.Currency.ID & ", 2)")
         MainWindow.RunModule("MANAGER_1")
         Core.NETCore.Manager.Manager.GetInterface.ShowDefaultInterface(Zakaznik, 0)
         Dim F = IxleZa.Manager.Manager.DefaultManagerInterface
@@ -201,6 +202,9 @@ Public Class ManagerTests
                 Assert.Equal(Zakaznik, CInt(Value("SELECT ID_Kontakt FROM DOKLADY WHERE ID=@ID AND ID_TypDokladu=2", ID)))
                 Assert.Equal(If(Doklad = "btnFaktura", 1, 6), CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID=@ID", ID)))
                 Assert.NotEqual("", Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", ID) & "")
+                Assert.Equal(21.0, CDbl(Value("SELECT DPHSazba FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND Cena_Celkem_PoSleve=100", ID)))
+                Assert.Equal(121.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
+                Assert.Equal(2, CInt(Value("SELECT ID_FormaUhrady FROM DOKLADY WHERE ID=@ID", ID)))
             Next
         Finally
             F.Close()

@@ -249,8 +249,8 @@ Public Class VydejkyTests
         Assert.True(Faktura > 0)
         Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID=@ID", Faktura)))
         Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", Faktura)))
-        ' Two items of 2 pieces at 40, totalled once the notes are on the invoice.
-        Assert.Equal(160.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", Faktura)))
+        ' Two items of 2 pieces at the selling price 60 (40 is their stock price), totalled once the notes are on the invoice.
+        Assert.Equal(240.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", Faktura)))
         Assert.Equal(Doprava, CInt(Value("SELECT ID_Doprava FROM DOKLADY WHERE ID=@ID", Faktura)))
     End Sub
 #End Region

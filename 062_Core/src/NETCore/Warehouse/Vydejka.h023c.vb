@@ -9,6 +9,7 @@ Partial Public Class Vydejka
         Dim ID As Integer = Prijemka.Zalozit(If(Prevod, Enums.DruhPohybu.PrevodZeSkladu, Enums.DruhPohybu.Vydej), Session, IDOdberatel, IDPrijemce, -1, Druh, IDSklad, IDObjednavka, Datum)
         If ID > 0 Then
             IDDoklad(ID) = -1
+            ZapsatMenuAUhradu(ID, IDOdberatel)
             Database.Execute("UPDATE DOKLADY_Prijemky SET ID_Doprava=@Doprava WHERE ID=@ID", "@Doprava", IDDoprava, "@ID", ID)
         End If
         Return ID

@@ -27,22 +27,34 @@ Public Class Vydejka
                                   ByVal IDSklad As Integer, ByVal Prevod As Boolean, ByVal IDObjednavka As Integer, Optional ByVal Options As CreateOptions = Nothing) As Integer
         Dim ID As Integer = Prijemka.Zalozit(If(Prevod, Enums.DruhPohybu.PrevodZeSkladu, Enums.DruhPohybu.Vydej), Session, IDOdberatel, IDPrijemce, -1, Druh, IDSklad, IDObjednavka, Now)
         ' Vydejka, ktera jeste neni na zadnem dokladu, ma ID_Doklad -1 (jak ji hleda rucni fakturace vydejek).
-        If ID > 0 Then IDDoklad(ID) = -1
+        If ID > 0 Then IDDoklad(ID) = -1 : ZapsatMenuAUhradu(ID, IDOdberatel)
         Return ID
     End Function
 
     ''' <summary>
+    ''' Zapise vydejce ID menu a formu uhrady odberatele IDOdberatel jako Core.Shared (038) Vydejka.Create:
+    ''' hlavni mena, cizi mena odberatele s jejim prodejnim kurzem a jeho vychozi forma uhrady.
+    ''' </summary>
+    Private Shared Sub ZapsatMenuAUhradu(ByVal ID As Integer, ByVal IDOdberatel As Integer)
+        Dim IDMena As Integer = [Shared].Partneri.Partner.IDCurrency(IDOdberatel)
+        Database.Execute("UPDATE DOKLADY_Prijemky SET ID_Mena=@Mena, ID_Mena_Cizi=@Cizi, Kurz=@Kurz, ID_FormaUhrady=@Forma WHERE ID=@ID", "@Mena", [Shared].WorldRegions.Currency.MainCurrency.ID, "@Cizi", IDMena,
+                         "@Kurz", [Shared].WorldRegions.ExchangeRates.GetExchnageRate2([Shared].WorldRegions.ExchangeRates.UsingTypes.SellInvoice, IDMena, IDOdberatel).exRateSell, "@Forma", CInt([Shared].Partneri.Partner.FormaUhrady(IDOdberatel)), "@ID", ID)
+    End Sub
+
+    ''' <summary>
     ''' Prida na vydejku polozku produktu IDProdukt (karta IDSkladKarta); se Zpracovat ji vyda z
-    ''' karty (snizi stav). Vraci ID polozky (-1 pri nulovem mnozstvi nebo chybe).
+    ''' karty (snizi stav). Polozku zapise Core.Shared (038) Vydejka.CreateItem (ceny v mene vydejky i
+    ''' cizi, DPH skupiny produktu, bez ni s BezDPH); Core k ni doplni jednotku, poznamku a vydejni cenu.
+    ''' Vraci ID polozky (-1 pri nulovem mnozstvi nebo chybe).
     ''' </summary>
     Public Shared Function CreateItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDVydejka As Integer, ByVal IDProdukt As Integer, ByVal IDSkladKarta As Integer, ByVal IDMJ As Integer,
                                       ByVal Mnozstvi As Double, ByVal Poznamka As String, ByVal CenaVydejni As Double, ByVal PC As Double, ByVal MOC As Double, ByVal IDMenaCeny As Integer,
                                       ByVal SlevaProcenta As Double, ByVal BezDPH As Boolean, ByVal IDVyrobek As Integer, ByVal Zpracovat As Boolean, Optional ByVal IDObjednavka As Integer = -1,
                                       Optional ByVal IDPripad As Integer = -1, Optional ByVal IDObjednavkaPolozka As Integer = -1, Optional ByVal IDProdejce As Integer = -1, Optional ByVal IDParentItem As Integer = -1, Optional ByVal Negate As Boolean = False,
                                       Optional ByVal IDReklamace As Integer = -1, Optional ByVal IDOriginItem As Integer = -1, Optional ByVal IDVratka As Integer = -1, Optional ByVal IDVratkaPolozka As Integer = -1, Optional ByVal IDSklad As Integer = -1, Optional ByVal IDPozice As Integer = -1) As Integer
-        Dim ID As Integer = Prijemka.ZapsatPolozku(IDVydejka, IDProdukt, IDSkladKarta, IDMJ, 0, Mnozstvi, Poznamka, CenaVydejni, Zpracovat)
-        ' Polozka vydejky, ktera jeste neni na zadnem dokladu, ma ID_Doklad -1 (jak ji hleda fakturace vydejek).
-        If ID > 0 Then PolozkaDoDokladu(-1, ID)
+        Dim ID As Integer = [Shared].NETCore.Sklad.Vydejka.CreateItem(IDVydejka, IDProdukt, IDSkladKarta, IDMJ, Mnozstvi, Poznamka, CenaVydejni, PC, MOC, IDMenaCeny, SlevaProcenta, BezDPH, IDVyrobek, Zpracovat,
+                                                                      IDObjednavka, IDPripad, IDObjednavkaPolozka, IDProdejce, IDParentItem, Negate, IDReklamace, IDOriginItem, IDVratka, IDVratkaPolozka, If(IDSklad > 0, IDSklad, Session.IDSklad))
+        If ID > 0 Then Database.Execute("UPDATE DOKLADY_Polozky SET ID_MJ=@MJ, Poznamka=@Poznamka, Cena_MJ_Nakupni=@Cena WHERE ID=@ID", "@MJ", IDMJ, "@Poznamka", Poznamka & "", "@Cena", CenaVydejni, "@ID", ID)
         Return ID
     End Function
 
