@@ -7,8 +7,6 @@ ALTER TABLE SYSTEM_Kontakty ADD
     AutoFinisherCashInvoiceOverloadBehavior int NULL,
     AutoFinisherCorrectionItemsBehavior int NULL,
     AutoFinisherCreditOverloadBehavior int NULL,
-    BonusPointsProfil int NULL,
-    BonusPointsType int NULL,
     ExcludeAutoFinisher int NULL,
     ExtID nvarchar(max) NULL,
     ExtIDUse int NULL,

@@ -353,16 +353,24 @@ Public Class PartneriTests
     <Fact>
     Public Sub Bonusy_PointsEarnedUsedAndLeftPerCustomer()
         Dim P = NewPartner("Test 046 Bonus")
-        Sql("INSERT INTO SYSTEM_Kontakty_Settings (IDPartner, BonusPointsType) VALUES (@P0, 1)", P)
         Sql("INSERT INTO SYSTEM_Kontakty_BonusPoints (ID_Partner, Points) VALUES (@P0, 100); INSERT INTO SYSTEM_Kontakty_BonusPoints (ID_Partner, Points) VALUES (@P0, 20)", P)
         Sql("INSERT INTO SYSTEM_Kontakty_BonusPointsUsing (ID_Partner, Points) VALUES (@P0, 30)", P)
-        Using F As New frmBonusPointsFullList
-            F.Show()
-            Dim R = WaitRow(Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1"), "ID", P)
-            Assert.Equal("Obecné nastavení", R.Cells("Vypocet").Value)
-            Assert.Equal(120, CDbl(R.Cells("BodyCelkem").Value))
-            Assert.Equal(90, CDbl(R.Cells("BodyDispozice").Value))
-        End Using
+        ' The system setting is given to the partner selected in the list (tool SetBonusProgram, frmSetBonus).
+        MainWindow.RunModule("KONTAKTY_SEZNAM_ALL")
+        Dim L = Application.OpenForms.OfType(Of frmPartneri).Last
+        L.Grd.Selected.Rows.Clear()
+        Rows(L.Grd, "ID", P).Single.Selected = True
+        Dialogs(Sub() ClickTool(Toolbar(L, "IToolbar1"), "SetBonusProgram"),
+                Sub(d)
+                    Find(Of RadioButton)(d, "optPocitatZakladni").Checked = True
+                    Find(Of Button)(d, "BtnOK").PerformClick()
+                End Sub)
+        Assert.Equal("Systémové", Rows(L.Grd, "ID", P).Single.Cells("BonusovyProfil").Value)
+        MainWindow.RunModule("PREHLED_BONUSY")
+        Dim R = WaitRow(Find(Of Core.IxleZaGrid)(Application.OpenForms.OfType(Of frmBonusPointsFullList).Last, "IxleZaGrid1"), "ID", P)
+        Assert.Equal("Obecné nastavení", R.Cells("Vypocet").Value)
+        Assert.Equal(120, CDbl(R.Cells("BodyCelkem").Value))
+        Assert.Equal(90, CDbl(R.Cells("BodyDispozice").Value))
     End Sub
 
     <Fact>

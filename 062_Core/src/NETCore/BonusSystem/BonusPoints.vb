@@ -6,9 +6,10 @@ Namespace NETCore.BonusSystem
 ''' </summary>
 Public Class BonusPoints
 
-    ''' <summary>Naplni Cbo profily bonusovych bodu a vybere IDSelected.</summary>
+    ''' <summary>Naplni Cbo prazdnou polozkou -1 (bez profilu) a profily bonusovych bodu a vybere IDSelected.</summary>
     Public Shared Sub LoadList_Profiles(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer)
         Cbo.Items.Clear()
+        Cbo.Items.Add(-1, "")
         Dim cm As New SqlCommand("SELECT ID, Name FROM SYSTEM_Kontakty_BonusPointsProfiles ORDER BY Name", Database.Connection)
         Dim rd As SqlDataReader = Nothing
         Try

@@ -259,235 +259,235 @@ Public Class Partner
 
     Public Shared Property BonusPointsProfil(ByVal ID As Integer) As Integer
         Get
-            Return Cislo(ID, "BonusPointsProfil")
+            Return CisloNastaveni(ID, "BonusPointsProfil")
         End Get
         Set(ByVal Value As Integer)
-            Nastavit(ID, "BonusPointsProfil", Value)
+            ZapsatNastaveni(ID, "BonusPointsProfil", Value)
         End Set
     End Property
 
     Public Shared Property BonusPointsType(ByVal ID As Integer) As BunusPointsTypes
         Get
-            Return CType(Cislo(ID, "BonusPointsType"), BunusPointsTypes)
+            Return CType(CisloNastaveni(ID, "BonusPointsType"), BunusPointsTypes)
         End Get
         Set(ByVal Value As BunusPointsTypes)
-            Nastavit(ID, "BonusPointsType", CInt(Value))
+            ZapsatNastaveni(ID, "BonusPointsType", CInt(Value))
         End Set
     End Property
 
     ''' <summary>
-    ''' Nastaveni objednavek partnera (profilu pod zapornym ID) ve sloupci Sloupec jeho radku
-    ''' SYSTEM_Kontakty_Settings bez strediska, odkud je cte 038 CustomOrderConfiguration; Nothing,
-    ''' kdyz radek nebo hodnota chybi.
+    ''' Nastaveni partnera (profilu objednavek pod zapornym ID) ve sloupci Sloupec jeho radku
+    ''' SYSTEM_Kontakty_Settings bez strediska, odkud je cte 038 CustomOrderConfiguration a 046
+    ''' (seznam partneru, prehled bonusu); Nothing, kdyz radek nebo hodnota chybi.
     ''' </summary>
-    Private Shared Function HodnotaObjednavek(ByVal ID As Integer, ByVal Sloupec As String) As Object
+    Private Shared Function HodnotaNastaveni(ByVal ID As Integer, ByVal Sloupec As String) As Object
         Return Database.Hodnota("SELECT " & Sloupec & " FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@ID AND isnull(IDStredisko,-1)=-1", "@ID", ID)
     End Function
 
-    Private Shared Function CisloObjednavek(ByVal ID As Integer, ByVal Sloupec As String) As Integer
-        Return CInt(Val(HodnotaObjednavek(ID, Sloupec) & ""))
+    Private Shared Function CisloNastaveni(ByVal ID As Integer, ByVal Sloupec As String) As Integer
+        Return CInt(Val(HodnotaNastaveni(ID, Sloupec) & ""))
     End Function
 
-    ''' <summary>Zapise nastaveni objednavek do radku partnera; kdyz jeste neni, zalozi jej (stredisko -1).</summary>
-    Private Shared Sub NastavitObjednavky(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
+    ''' <summary>Zapise nastaveni do radku partnera; kdyz jeste neni, zalozi jej (stredisko -1).</summary>
+    Private Shared Sub ZapsatNastaveni(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
         If Database.Execute("UPDATE SYSTEM_Kontakty_Settings SET " & Sloupec & "=@Value WHERE IDPartner=@ID AND isnull(IDStredisko,-1)=-1", "@Value", Value, "@ID", ID) = 0 Then
             Database.Execute("INSERT INTO SYSTEM_Kontakty_Settings (IDPartner, IDStredisko, " & Sloupec & ") VALUES (@ID, -1, @Value)", "@ID", ID, "@Value", Value)
         End If
     End Sub
 
     ''' <summary>Priznak zapsany jako 1/0.</summary>
-    Private Shared Sub NastavitObjednavky(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Boolean)
-        NastavitObjednavky(ID, Sloupec, If(Value, 1, 0))
+    Private Shared Sub ZapsatNastaveni(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Boolean)
+        ZapsatNastaveni(ID, Sloupec, If(Value, 1, 0))
     End Sub
 
     Public Shared Property CustomOrderOption(ByVal ID As Integer) As CustomOrderTypes
         Get
-            Return CType(CisloObjednavek(ID, "OrderCustom"), CustomOrderTypes)
+            Return CType(CisloNastaveni(ID, "OrderCustom"), CustomOrderTypes)
         End Get
         Set(ByVal Value As CustomOrderTypes)
-            NastavitObjednavky(ID, "OrderCustom", CInt(Value))
+            ZapsatNastaveni(ID, "OrderCustom", CInt(Value))
         End Set
     End Property
 
     Public Shared Property CustomOrderProfileID(ByVal ID As Integer) As Integer
         Get
-            Dim v As Object = HodnotaObjednavek(ID, "OrderCustom_IDProfile")
+            Dim v As Object = HodnotaNastaveni(ID, "OrderCustom_IDProfile")
             If v Is Nothing Then Return -1
             Return CInt(v)
         End Get
         Set(ByVal Value As Integer)
-            NastavitObjednavky(ID, "OrderCustom_IDProfile", Value)
+            ZapsatNastaveni(ID, "OrderCustom_IDProfile", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_BasicAllow(ByVal ID As Integer) As Boolean
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Basic") <> 0
+            Return CisloNastaveni(ID, "OrderCustom_Basic") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            NastavitObjednavky(ID, "OrderCustom_Basic", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Basic", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_BasicIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Basic_IDAlternativeStock")
+            Return CisloNastaveni(ID, "OrderCustom_Basic_IDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
-            NastavitObjednavky(ID, "OrderCustom_Basic_IDAlternativeStock", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Basic_IDAlternativeStock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_BasicIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Basic_IDTransport")
+            Return CisloNastaveni(ID, "OrderCustom_Basic_IDTransport")
         End Get
         Set(ByVal Value As Integer)
-            NastavitObjednavky(ID, "OrderCustom_Basic_IDTransport", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Basic_IDTransport", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_BasicTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Basic_TakeBO") <> 0
+            Return CisloNastaveni(ID, "OrderCustom_Basic_TakeBO") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            NastavitObjednavky(ID, "OrderCustom_Basic_TakeBO", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Basic_TakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_IntradayAllow(ByVal ID As Integer) As Boolean
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Intraday") <> 0
+            Return CisloNastaveni(ID, "OrderCustom_Intraday") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            NastavitObjednavky(ID, "OrderCustom_Intraday", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Intraday", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_IntradayIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Intraday_IDAlternativeStock")
+            Return CisloNastaveni(ID, "OrderCustom_Intraday_IDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
-            NastavitObjednavky(ID, "OrderCustom_Intraday_IDAlternativeStock", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Intraday_IDAlternativeStock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_IntradayIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Intraday_IDTransport")
+            Return CisloNastaveni(ID, "OrderCustom_Intraday_IDTransport")
         End Get
         Set(ByVal Value As Integer)
-            NastavitObjednavky(ID, "OrderCustom_Intraday_IDTransport", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Intraday_IDTransport", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_IntradayTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Intraday_TakeBO") <> 0
+            Return CisloNastaveni(ID, "OrderCustom_Intraday_TakeBO") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            NastavitObjednavky(ID, "OrderCustom_Intraday_TakeBO", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Intraday_TakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_PersonalFastAllow(ByVal ID As Integer) As Boolean
         Get
-            Return CisloObjednavek(ID, "OrderCustom_PersonalFast") <> 0
+            Return CisloNastaveni(ID, "OrderCustom_PersonalFast") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            NastavitObjednavky(ID, "OrderCustom_PersonalFast", Value)
+            ZapsatNastaveni(ID, "OrderCustom_PersonalFast", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_PersonalFastIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return CisloObjednavek(ID, "OrderCustom_PersonalFast_IDAlternativeStock")
+            Return CisloNastaveni(ID, "OrderCustom_PersonalFast_IDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
-            NastavitObjednavky(ID, "OrderCustom_PersonalFast_IDAlternativeStock", Value)
+            ZapsatNastaveni(ID, "OrderCustom_PersonalFast_IDAlternativeStock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_PersonalFastTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return CisloObjednavek(ID, "OrderCustom_PersonalFast_TakeBO") <> 0
+            Return CisloNastaveni(ID, "OrderCustom_PersonalFast_TakeBO") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            NastavitObjednavky(ID, "OrderCustom_PersonalFast_TakeBO", Value)
+            ZapsatNastaveni(ID, "OrderCustom_PersonalFast_TakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockAllow(ByVal ID As Integer) As Boolean
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Stock") <> 0
+            Return CisloNastaveni(ID, "OrderCustom_Stock") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            NastavitObjednavky(ID, "OrderCustom_Stock", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Stock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Stock_IDAlternativeStock")
+            Return CisloNastaveni(ID, "OrderCustom_Stock_IDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
-            NastavitObjednavky(ID, "OrderCustom_Stock_IDAlternativeStock", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Stock_IDAlternativeStock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Stock_IDTransport")
+            Return CisloNastaveni(ID, "OrderCustom_Stock_IDTransport")
         End Get
         Set(ByVal Value As Integer)
-            NastavitObjednavky(ID, "OrderCustom_Stock_IDTransport", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Stock_IDTransport", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return CisloObjednavek(ID, "OrderCustom_Stock_TakeBO") <> 0
+            Return CisloNastaveni(ID, "OrderCustom_Stock_TakeBO") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            NastavitObjednavky(ID, "OrderCustom_Stock_TakeBO", Value)
+            ZapsatNastaveni(ID, "OrderCustom_Stock_TakeBO", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockProducentAllow(ByVal ID As Integer) As Boolean
         Get
-            Return CisloObjednavek(ID, "OrderCustom_StockProducent") <> 0
+            Return CisloNastaveni(ID, "OrderCustom_StockProducent") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            NastavitObjednavky(ID, "OrderCustom_StockProducent", Value)
+            ZapsatNastaveni(ID, "OrderCustom_StockProducent", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockProducentIDAlternativeStock(ByVal ID As Integer) As Integer
         Get
-            Return CisloObjednavek(ID, "OrderCustom_StockProducent_IDAlternativeStock")
+            Return CisloNastaveni(ID, "OrderCustom_StockProducent_IDAlternativeStock")
         End Get
         Set(ByVal Value As Integer)
-            NastavitObjednavky(ID, "OrderCustom_StockProducent_IDAlternativeStock", Value)
+            ZapsatNastaveni(ID, "OrderCustom_StockProducent_IDAlternativeStock", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockProducentIDTransport(ByVal ID As Integer) As Integer
         Get
-            Return CisloObjednavek(ID, "OrderCustom_StockProducent_IDTransport")
+            Return CisloNastaveni(ID, "OrderCustom_StockProducent_IDTransport")
         End Get
         Set(ByVal Value As Integer)
-            NastavitObjednavky(ID, "OrderCustom_StockProducent_IDTransport", Value)
+            ZapsatNastaveni(ID, "OrderCustom_StockProducent_IDTransport", Value)
         End Set
     End Property
 
     Public Shared Property CustomOrder_StockProducentTakeBO(ByVal ID As Integer) As Boolean
         Get
-            Return CisloObjednavek(ID, "OrderCustom_StockProducent_TakeBO") <> 0
+            Return CisloNastaveni(ID, "OrderCustom_StockProducent_TakeBO") <> 0
         End Get
         Set(ByVal Value As Boolean)
-            NastavitObjednavky(ID, "OrderCustom_StockProducent_TakeBO", Value)
+            ZapsatNastaveni(ID, "OrderCustom_StockProducent_TakeBO", Value)
         End Set
     End Property
 
@@ -737,7 +737,7 @@ Public Class Partner
 #End Region
 
 #Region "Dalsi udaje partnera"
-    ''' <summary>Zpusob pridelovani bonusovych bodu (SYSTEM_Kontakty.BonusPointsType).</summary>
+    ''' <summary>Zpusob pridelovani bonusovych bodu (SYSTEM_Kontakty_Settings.BonusPointsType).</summary>
     Public Enum BunusPointsTypes
         Off = 0
         ppNONE = 0
