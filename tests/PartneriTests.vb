@@ -318,6 +318,21 @@ Public Class PartneriTests
         Assert.True(Konfigurace.CustomOrder_BasicAllow)
     End Sub
 
+    ''' <summary>
+    ''' The card's Bonus button (frmBonusInfo) saves the system setting for a partner that has no
+    ''' bonus profile yet (its empty profile item is selected), where the bonus overview reads it.
+    ''' </summary>
+    <Fact>
+    Public Sub KartaPartnera_BonusSettingSavedForAPartnerWithoutProfile()
+        Dim P = NewPartner("Test 046 Bonus karta")
+        Dim Karta = KartaZeSeznamu(P)
+        Klik(Find(Of Control)(Karta, "btnBonus"))
+        Dim B = Application.OpenForms.OfType(Of frmBonusInfo).Last
+        Find(Of RadioButton)(B, "optPocitatZakladni").Checked = True
+        Klik(Find(Of Control)(B, "BtnUlozit"))
+        Assert.Equal({1, -1}, {CInt(Sql("SELECT BonusPointsType FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@P0", P)), CInt(Val(Sql("SELECT BonusPointsProfil FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@P0", P) & ""))})
+    End Sub
+
     <Fact>
     Public Sub Licence_ListedWithTheirCurrentPriceAndPlanAndFoundByCustomer()
         Dim P = NewPartner("Test 046 Licence")

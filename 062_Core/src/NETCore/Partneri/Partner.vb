@@ -259,7 +259,9 @@ Public Class Partner
 
     Public Shared Property BonusPointsProfil(ByVal ID As Integer) As Integer
         Get
-            Return CisloNastaveni(ID, "BonusPointsProfil")
+            Dim v As Object = HodnotaNastaveni(ID, "BonusPointsProfil")
+            If v Is Nothing Then Return -1
+            Return CInt(v)
         End Get
         Set(ByVal Value As Integer)
             ZapsatNastaveni(ID, "BonusPointsProfil", Value)
