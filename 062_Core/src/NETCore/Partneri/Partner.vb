@@ -259,9 +259,7 @@ Public Class Partner
 
     Public Shared Property BonusPointsProfil(ByVal ID As Integer) As Integer
         Get
-            Dim v As Object = HodnotaNastaveni(ID, "BonusPointsProfil")
-            If v Is Nothing Then Return -1
-            Return CInt(v)
+            Return CInt(If(HodnotaNastaveni(ID, "BonusPointsProfil"), -1))
         End Get
         Set(ByVal Value As Integer)
             ZapsatNastaveni(ID, "BonusPointsProfil", Value)
@@ -313,9 +311,7 @@ Public Class Partner
 
     Public Shared Property CustomOrderProfileID(ByVal ID As Integer) As Integer
         Get
-            Dim v As Object = HodnotaNastaveni(ID, "OrderCustom_IDProfile")
-            If v Is Nothing Then Return -1
-            Return CInt(v)
+            Return CInt(If(HodnotaNastaveni(ID, "OrderCustom_IDProfile"), -1))
         End Get
         Set(ByVal Value As Integer)
             ZapsatNastaveni(ID, "OrderCustom_IDProfile", Value)

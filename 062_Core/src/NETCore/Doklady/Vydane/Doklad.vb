@@ -95,8 +95,9 @@ Public Class Doklad
             Dim NoveID As Integer = CInt(cm.ExecuteScalar)
             ZalozitCustomInfo(NoveID)
             ZapsatSloupec(NoveID, "Cislo_Dokladu", If(Options.CisloDokladu <> "", Options.CisloDokladu, NoveCislo(Session, NoveID)))
-            If Options.IDPartner > 0 Then ImportInfoOdberatel(NoveID, Options.IDPartner, IDMenaCizi(NoveID))
-            If Options.IDPrijemce > 0 Then ImportInfoPrijemce(NoveID, Options.IDPrijemce, IDMenaCizi(NoveID))
+            Dim Mena As Integer = IDMenaCizi(NoveID)
+            If Options.IDPartner > 0 Then ImportInfoOdberatel(NoveID, Options.IDPartner, Mena)
+            If Options.IDPrijemce > 0 Then ImportInfoPrijemce(NoveID, Options.IDPrijemce, Mena)
             Return NoveID
         Finally
             Database.Close(cm)
