@@ -119,15 +119,17 @@ GO
 INSERT INTO UCTO_DPH_CIS_Sazby (Nazev, Sazba, Vstup, Vystup, Vstup_Radek, Vystup_Radek) VALUES
     (N'Tuzemské plnění 21 %', 21, 1, 1, 40, 1), (N'Tuzemské plnění 12 %', 12, 1, 1, 41, 2)
 GO
--- A VAT entry's rate in per cent (Sazba) beside its classification (ID_Sazba), and how it was
--- entered (ID_Zadani 2: by hand in Add_PolozkaDPH).
+-- A VAT entry's rate in per cent (Sazba) beside its classification (ID_Sazba), how it was
+-- entered (ID_Zadani 2: by hand in Add_PolozkaDPH) and its GUID, whose prefix ('A_', 'B_')
+-- frmRozdil_DPH_UCTO sums by.
 ALTER TABLE UCTO_DPH ADD
     Uzamceno int NULL,
     Kurz float NULL,
     ID_Mena int NULL,
     ID_Radek int NULL,
     Sazba float NULL,
-    ID_Zadani int NULL
+    ID_Zadani int NULL,
+    GUID nvarchar(50) NULL
 GO
 ALTER TABLE UCTO_DPH_Archiv ADD
     Uzamceno int NULL,
@@ -135,7 +137,8 @@ ALTER TABLE UCTO_DPH_Archiv ADD
     ID_Mena int NULL,
     ID_Radek int NULL,
     Sazba float NULL,
-    ID_Zadani int NULL
+    ID_Zadani int NULL,
+    GUID nvarchar(50) NULL
 GO
 -- Kinds of VAT entry and the VAT statements (tax return, summary report, tax documents).
 CREATE TABLE UCTO_DPH_CIS_TypyPolozek (

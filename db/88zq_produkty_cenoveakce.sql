@@ -2,9 +2,10 @@
 -- frmAkce, its item lists CenoveAkcePolozky, CenoveAkcePolozkyZaBodyKarty/Skupiny and the
 -- conditional items ctlSPECPolozky, frmPodminenaPolozka, ctlPPPodminky, ctlPPPolozky and addPP*;
 -- SKLAD_Produkty_Akce and its items are made in 88zd_objednavky_editor.sql).
--- The columns of an action that frmAkce loads and saves, and its HTML page (frmAkceHTML).
+-- The columns of an action that frmAkce loads and saves, and its HTML page (frmAkceHTML). A new
+-- action (Database.NewID) has the type -1, frmAkce's "<není nastaveno>".
 ALTER TABLE SKLAD_Produkty_Akce ADD
-    IDTyp int NULL,
+    IDTyp int NULL DEFAULT -1,
     IDInfoTyp int NULL,
     ShopCatalogueType int NULL,
     ID_Page int NULL,

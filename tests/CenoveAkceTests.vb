@@ -70,13 +70,15 @@ Public Class CenoveAkceTests
         Return Application.OpenForms.OfType(Of IxleZa.Produkty.frmAkce)().Last()
     End Function
 
+    ''' <summary>A new action (Add, on the row that Database.NewID makes) opens and saves with no error box.</summary>
     <Fact>
     Public Sub CenoveAkce_ActionWithTwoItemsSavedAndListed()
         Dim P1 = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T022G1', 1); SELECT SCOPE_IDENTITY()"))
         Dim P2 = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T022G2', 1); SELECT SCOPE_IDENTITY()"))
         Using F As New IxleZa.Produkty.FrmCenoveAkce With {.ModuleKey = "CENOVE_AKCE"}
             F.Show()
-            Dim A = NovaAkce(F)
+            Dim A As IxleZa.Produkty.frmAkce = Nothing
+            Assert.Empty(ErrorBoxes(Sub() A = NovaAkce(F)))
             Dim Polozky = Find(Of Control)(A, "CenoveAkcePolozky1")
             Dialogs(Sub() Nastroj(Polozky, "tbDefault", "Add"), Polozka(P1, 120))
             Dialogs(Sub() Nastroj(Polozky, "tbDefault", "Add"), Polozka(P2, 80.5))
@@ -85,7 +87,7 @@ Public Class CenoveAkceTests
             Find(Of Control)(A, "TxtNazev").Text = "T022G Akce"
             A.DT_Od.Value = #12/1/2026#
             A.DT_Do.Value = #12/31/2026#
-            Find(Of Button)(A, "BtnOK").PerformClick()
+            Assert.Empty(ErrorBoxes(Sub() Find(Of Button)(A, "BtnOK").PerformClick()))
             Nastroj(Find(Of Control)(F, "CenoveAkce1"), "UltraToolbarsManager1", "Refresh")
             Dim Radek = Find(Of UltraGrid)(F, "Grd").Rows.Cast(Of UltraGridRow).Single(Function(r) CStr(r.Cells("Nazev").Value) = "T022G Akce")
             Dim ID = CInt(Radek.Cells("ID").Value)

@@ -40,10 +40,47 @@ Public Class ProduktyObrazovkyTests
             Assert.Equal(1, CInt(Skupina.Cells("PocetPodskupin").Value))
             Skupina.Selected = True
             Grid.ActiveRow = Skupina
-            Dim Lista = DirectCast(F.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(F), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
-            GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Lista, {Lista.Tools("SetLocked")})
+            Nastroj(F, "SetLocked")
         End Using
         Assert.Equal(1, CInt(Value("SELECT Locked FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", Sk)))
+    End Sub
+
+    ''' <summary>Clicks the structure's tool, as its toolbar does.</summary>
+    Private Shared Sub Nastroj(F As Form, Klic As String)
+        Dim Lista = DirectCast(F.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(F), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+        GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Lista, {Lista.Tools(Klic)})
+    End Sub
+
+    ''' <summary>
+    ''' The structure's ExportIntrastat (frmExportIntrastat) runs with no error box and writes the
+    ''' groups, each subgroup under its group's name, with their customs codes to the file chosen.
+    ''' </summary>
+    <Fact>
+    Public Sub SkladStruktura_IntrastatExportWritesGroupsAndSubgroups()
+        Dim Sk = CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev, CelniKod) VALUES (1, 0, 'T022E Sk', '8708'); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev, CelniKod) VALUES (2, " & Sk & ", 'T022E Pod', '870830')")
+        Dim Soubor = IO.Path.Combine(IO.Path.GetTempPath(), "intrastat-" & Guid.NewGuid.ToString("N") & ".xlsx")
+        Using F As New IxleZa.Produkty.frmStruktura With {.ModuleKey = "SKLAD_STRUKTURA"}
+            F.Show()
+            Assert.Empty(ErrorBoxes(Sub() Nastroj(F, "ExportIntrastat"),
+                                    Sub(d)
+                                        ' Mono's dialog lists its folder on a worker thread that must finish before it closes.
+                                        Dim Until = Now.AddSeconds(1.5)
+                                        Do While Now < Until
+                                            Application.DoEvents()
+                                            Threading.Thread.Sleep(20)
+                                        Loop
+                                        d.Controls.OfType(Of ComboBox).First(Function(c) c.Text = "Export.xlsx").Text = Soubor
+                                        d.Controls.OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()
+                                    End Sub))
+        End Using
+        Using Pkg As New OfficeOpenXml.ExcelPackage(New IO.FileInfo(Soubor))
+            Dim Ws = Pkg.Workbook.Worksheets(1)
+            Dim Radky = Enumerable.Range(2, Ws.Dimension.End.Row - 1).Select(Function(r) Ws.Cells(r, 1).Text & "/" & Ws.Cells(r, 2).Text & "/" & Ws.Cells(r, 3).Text).ToList
+            Assert.Contains("T022E Sk//8708", Radky)
+            Assert.Contains("T022E Sk/T022E Pod/870830", Radky)
+        End Using
+        IO.File.Delete(Soubor)
     End Sub
 
     <Fact>

@@ -88,4 +88,34 @@ Public Module TestHelpers
         Globalization.CultureInfo.DefaultThreadCurrentCulture = C
         Threading.Thread.CurrentThread.CurrentCulture = C
     End Sub
+
+    ''' <summary>
+    ''' Runs Action with the error handler's boxes shown, as the program shows them; returns the text
+    ''' of each message box, which is closed. Any other modal window that Action opens goes to Krok.
+    ''' </summary>
+    Public Function ErrorBoxes(Action As Action, Optional Krok As Action(Of Form) = Nothing) As List(Of String)
+        Dim Texts As New List(Of String), Done As New List(Of Form)
+        Core.[Shared].ErrorHandler.IsUiEnabled = True
+        Try
+            Using Tick As New Timer With {.Interval = 100}
+                AddHandler Tick.Tick, Sub()
+                                          Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not Done.Contains(x))
+                                          If Dlg Is Nothing Then Return
+                                          Done.Add(Dlg)
+                                          If Dlg.GetType.Name = "MessageBoxForm" Then
+                                              Texts.Add(CStr(Dlg.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dlg)))
+                                              Dlg.Close()
+                                          ElseIf Krok IsNot Nothing Then
+                                              Dlg.BeginInvoke(New MethodInvoker(Sub() Krok(Dlg)))
+                                          End If
+                                      End Sub
+                Tick.Start()
+                Action()
+                Application.DoEvents()
+            End Using
+        Finally
+            Core.[Shared].ErrorHandler.IsUiEnabled = False
+        End Try
+        Return Texts
+    End Function
 End Module

@@ -463,6 +463,28 @@ Public Class UctoTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The ledger's tool Tools_Differ_DPH_UCTO (frmRozdil_DPH_UCTO) opens with no error box and lists a
+    ''' document of the month whose 343000 lines differ from its VAT entries.
+    ''' </summary>
+    <Fact>
+    Public Sub UCTO_HLAVNIKNIHA_TheVatAgainstLedgerToolListsADocumentWhoseAmountsDiffer()
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum) VALUES ('FV-DPH-3', getdate()); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("INSERT INTO UCTO_Denik (ID_Doklad, Datum, UCT_MD, UCT_MD_Castka) VALUES (@ID, getdate(), '000-000-343000-000', 210)", Doklad)
+            MainWindow.RunModule("UCTO_HLAVNIKNIHA", True)
+            Using F = MainWindow.MdiChildren.OfType(Of FrmHlavniUcetniKniha).Last
+                Assert.Empty(ErrorBoxes(Sub() ClickTool(F, "Přehled dokladů s rodílnou částkou v deníku DPH a v účetnictví")))
+                Using R = Application.OpenForms.OfType(Of frmRozdil_DPH_UCTO).Last
+                    Dim Radek = Rows(Find(Of UltraGrid)(R, "Grd")).Single(Function(x) x.Cells("Cislo_Dokladu").Value & "" = "FV-DPH-3")
+                    Assert.Equal(210D, CDec(Radek.Cells("CastkaUcto").Value))
+                End Using
+            End Using
+        Finally
+            Value("DELETE FROM UCTO_Denik WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub UCTO_VYKAZY_ABalanceSheetCompiledForAYearSumsTheAccountsBalancesByLine()
         Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('221901', N'Banka test', 1); SELECT SCOPE_IDENTITY()")))

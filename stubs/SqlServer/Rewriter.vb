@@ -60,6 +60,7 @@ Public Class Rewriter
 
     Public Shared Function Rewrite(toks As List(Of Token), ctx As IRewriteContext) As Rewritten
         Dim r As New Rewriter(toks, ctx)
+        r.UnionOrder()
         r.Res.Sql = r.Statement()
         Return r.Res
     End Function
@@ -391,6 +392,65 @@ Public Class Rewriter
         Return "update " & TargetTable(target, fromAt + 1, Tl.Count) & " as ixl_u set " & String.Join(", ", cols.Select(Function(c, n) c & " = " & If(lone(n), exprs(n), "ixl_q.ixl_c" & n))) &
                " from (select " & Ident(target.Value, True) & ".ctid as ixl_ctid" & sel & " " & Range(fromAt, Tl.Count) & ") ixl_q where ixl_u.ctid = ixl_q.ixl_ctid"
     End Function
+
+    ''' <summary>
+    ''' SQL Server sorts a UNION (EXCEPT, INTERSECT) by an ORDER BY item that is an expression of the
+    ''' first SELECT's list (ORDER BY t.Nazev for "t.Nazev as Skupina"); PostgreSQL takes only output
+    ''' names and positions there, so such an item becomes that column's position.
+    ''' </summary>
+    Private Sub UnionOrder()
+        Dim Key = Function(a As Integer, b As Integer) String.Join(" ", Tl.GetRange(a, b - a).Select(Function(t) If(t.Kind = TokKind.Str, "'", "") & t.Value.ToLowerInvariant()))
+        Dim o = 0
+        While o < Tl.Count - 1
+            If Not (Tl(o).Is_("ORDER") AndAlso Tl(o + 1).Is_("BY")) Then o += 1 : Continue While
+            ' the query that the ORDER BY ends: from the "(" that holds it (or the start) to its ")" (or the end)
+            Dim s = o, d = 0
+            While s > 0 AndAlso Not (Tl(s - 1).Text = "(" AndAlso d = 0)
+                s -= 1
+                If Tl(s).Text = ")" Then d += 1
+                If Tl(s).Text = "(" Then d -= 1
+            End While
+            Dim e = o + 2
+            d = 0
+            While e < Tl.Count AndAlso Not (Tl(e).Text = ")" AndAlso d = 0)
+                If Tl(e).Text = "(" Then d += 1
+                If Tl(e).Text = ")" Then d -= 1
+                e += 1
+            End While
+            Dim u = FindTop(s, o, "UNION", "EXCEPT", "INTERSECT")
+            Dim sel = If(u < 0, -1, FindTop(s, u, "SELECT"))
+            If sel < 0 Then o += 2 : Continue While
+            Dim k = sel + 1
+            If Tok(k).Is_("DISTINCT", "ALL") Then k += 1
+            If Tok(k).Is_("TOP") Then k = If(Tok(k + 1).Text = "(", Match(k + 1) + 1, k + 2)
+            If Tok(k).Is_("PERCENT") Then k += 1
+            If Tok(k).Is_("WITH") AndAlso Tok(k + 1).Is_("TIES") Then k += 2
+            Dim fromAt = FindTop(k, u, "FROM", "INTO")
+            ' the first SELECT's expressions, without their aliases (AS x, or a name after the expression)
+            Dim exprs = Split(k, If(fromAt < 0, u, fromAt)).Select(Function(p)
+                                                                       Dim b = p(1)
+                                                                       If b - p(0) > 2 AndAlso Tok(b - 2).Is_("AS") Then
+                                                                           b -= 2
+                                                                       ElseIf b - p(0) > 1 AndAlso (Tok(b - 1).Kind = TokKind.Quoted OrElse (Tok(b - 1).Kind = TokKind.Word AndAlso Not Tok(b - 1).Is_("END", "NULL"))) AndAlso
+                                                                              (Tok(b - 2).Kind <> TokKind.Op OrElse Tok(b - 2).Text = ")") Then
+                                                                           b -= 1
+                                                                       End If
+                                                                       Return Key(p(0), b)
+                                                                   End Function).ToList()
+            Dim stopAt = FindTop(o + 2, e, "OFFSET", "FOR", "OPTION")
+            Dim items = Split(o + 2, If(stopAt < 0, e, stopAt))
+            For n = items.Count - 1 To 0 Step -1
+                Dim a = items(n)(0), b = items(n)(1)
+                If b > a AndAlso Tok(b - 1).Is_("ASC", "DESC") Then b -= 1
+                If b <= a OrElse (b - a = 1 AndAlso Tl(a).Kind = TokKind.Num) Then Continue For
+                Dim col = exprs.IndexOf(Key(a, b))
+                If col < 0 Then Continue For
+                Tl.RemoveRange(a, b - a)
+                Tl.Insert(a, New Token(TokKind.Num, CStr(col + 1), CStr(col + 1), True))
+            Next
+            o += 2
+        End While
+    End Sub
 #End Region
 
 #Region "Expressions"
