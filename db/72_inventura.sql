@@ -189,6 +189,5 @@ ALTER TABLE DOKLADY_Prijemky ADD
 GO
 
 ALTER TABLE DOKLADY_Polozky ADD
-    ID_MJ int NULL,
     Poznamka nvarchar(300) NULL
 GO

@@ -46,12 +46,12 @@ Public Class DokladyVydaneTests
         Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", Report)
     End Sub
 
-    ''' <summary>An invoice of the partner numbered Cislo, two goods items (2 x 100 and 1 x 50), or of Produkt 2 x 150, its total recalculated.</summary>
+    ''' <summary>An invoice of the partner numbered Cislo, two goods items (2 x 100 and 1 x 50), or of Produkt 2 x 150, in ks, its total recalculated.</summary>
     Private Function Faktura(Cislo As String, Optional Produkt As Integer = -1) As Integer
         Dim ID = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.IDPartner = Partner, .IDPrijemce = Partner})
         Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
         For Each p In If(Produkt > 0, {(2.0, 150.0)}, {(2.0, 100.0), (1.0, 50.0)})
-            Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(Session, ID, Produkt, -1, -1, p.Item1, "", 0, p.Item2, p.Item2, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+            Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(Session, ID, Produkt, -1, 3, p.Item1, "", 0, p.Item2, p.Item2, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
         Next
         Core.NETCore.Doklady.Vydane.Doklad.PrepocetDokladu(ID)
         Value("UPDATE DOKLADY SET Cislo_Dokladu=N'" & Cislo & "', Adresa_ODB_Nazev=N'Odběratel seznam 052' WHERE ID=@ID", ID)
@@ -85,6 +85,16 @@ Public Class DokladyVydaneTests
         Dim Bar = DirectCast(Ctl.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
         GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Opens the document of row R (double-click) in its editor, error boxes shown, and runs Krok on the editor.</summary>
+    Private Shared Sub Otevrit(F As Form, R As UltraGridRow, Krok As Action(Of Form))
+        Core.[Shared].ErrorHandler.IsUiEnabled = True
+        Try
+            Dialogy(Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Core.IxleZaGrid)(F, "Grd"), {New DataGridViewCellEventArgs(0, R.Index)}), Krok)
+        Finally
+            Core.[Shared].ErrorHandler.IsUiEnabled = False
+        End Try
     End Sub
 
     ''' <summary>The list shows the invoice found by its number with its customer, total and what is left to pay.</summary>
@@ -362,22 +372,64 @@ Public Class DokladyVydaneTests
             Nastroj(F, "CreateDobropis")
             Dim R = Najit(F, CStr(Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID_OriginDocument=@ID AND ID_DruhDokladu=8", ID)))
             Assert.Equal(-363.0, CDbl(R.Cells("Castka").Value))
-            Core.[Shared].ErrorHandler.IsUiEnabled = True
-            Try
-                Dialogy(Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Core.IxleZaGrid)(F, "Grd"), {New DataGridViewCellEventArgs(0, R.Index)}),
-                        Sub(Editor)
-                            Obdobi = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Editor, "CboMesic").Value & "/" & Find(Of Ixleza.Controls.INumericEditor)(Editor, "nm_Rok").Value
-                            Dim P = Find(Of IxleZa.Vydej.Rozpis_DPH)(Editor, "Rozpis_DPH1")
-                            Rozpis = Replace(Find(Of Control)(P, "nm_Castka_kUhrade").Text, " ", "") & String.Concat(Find(Of Core.IxleZaGrid)(P, "Grd").Rows.Cast(Of UltraGridRow).Select(Function(x) " | " & String.Join(" ", {"Sazba", "Zaklad", "Dan"}.Select(Function(c) CDbl(x.Cells(c).Value)))))
-                            Klik(Find(Of Control)(Editor, "BtnStorno"))
-                        End Sub)
-            Finally
-                Core.[Shared].ErrorHandler.IsUiEnabled = False
-            End Try
+            Otevrit(F, R, Sub(Editor)
+                              Obdobi = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Editor, "CboMesic").Value & "/" & Find(Of Ixleza.Controls.INumericEditor)(Editor, "nm_Rok").Value
+                              Dim P = Find(Of IxleZa.Vydej.Rozpis_DPH)(Editor, "Rozpis_DPH1")
+                              Rozpis = Replace(Find(Of Control)(P, "nm_Castka_kUhrade").Text, " ", "") & String.Concat(Find(Of Core.IxleZaGrid)(P, "Grd").Rows.Cast(Of UltraGridRow).Select(Function(x) " | " & String.Join(" ", {"Sazba", "Zaklad", "Dan"}.Select(Function(c) CDbl(x.Cells(c).Value)))))
+                              Klik(Find(Of Control)(Editor, "BtnStorno"))
+                          End Sub)
         End Using
         Value("DELETE FROM SKLAD_Produkty WHERE ID IN (@ID, " & Skupina & ")", Produkt)
         Assert.Empty(Shown)
         Assert.Equal(Now.Month & "/" & Now.Year, Obdobi)
         Assert.Equal("-363,00 | 21 -300 -63", Rozpis)
+    End Sub
+
+    ''' <summary>
+    ''' The credit note's items tool AddEditor (frmVydejka_Editor, in the credit note opened from the
+    ''' list) lists the customer's sold item of 2 ks at 150 (21 %); Přidat (mínusem, with the percentage)
+    ''' copies it with its quantity and unit, the price changed by the percentage, and closing the tool
+    ''' reloads the credit note's items without an error box: -2 ks at 150, -363 with VAT; at 10 % 135.
+    ''' </summary>
+    <Theory>
+    <InlineData(0, 150.0, -363.0)>
+    <InlineData(10, 135.0, -326.7)>
+    Public Sub AddEditor_CopiesTheSoldItemsQuantityUnitAndPercentage(Procenta As Integer, Cena As Double, SDPH As Double)
+        Dim Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_SazbaDPH) VALUES (1, N'T052E-AE', 1) SELECT SCOPE_IDENTITY()"))
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, @ID, N'T052E-AE') SELECT SCOPE_IDENTITY()", Skupina))
+        Dim Prodej = Faktura("T052E-13", Produkt)
+        ' The item was issued on an issue note (the editor lists issued items).
+        Dim Vydejka = Core.NETCore.Warehouse.Vydejka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Partner, Partner, Core.NETCore.Warehouse.Enums.DruhVydeje.VydejkaMaterial, 1, False, -1)
+        Core.NETCore.Doklady.Vydane.Polozka.IDDokladSkladovy(CInt(Value("SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", Prodej))) = Vydejka
+        Dim Dobropis = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.DruhDokladu = Core.NETCore.Doklady.Vydane.Enums.Druhy.Dobropis, .IDPartner = Partner, .IDPrijemce = Partner})
+        Value("UPDATE DOKLADY SET Cislo_Dokladu=N'T052E-14' WHERE ID=@ID", Dobropis)
+        Dim Radky As Double() = Nothing
+        MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
+        Application.DoEvents()
+        Using F = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
+            Otevrit(F, Najit(F, "T052E-14"),
+                    Sub(Editor)
+                        Dim Polozky = Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(Editor, "Polozky")
+                        Dialogy(Sub() VydejkaEditorTests.ClickTool(Polozky, "AddEditor"),
+                                Sub(Vyber)
+                                    Dim Prodane = Find(Of Core.IxleZaGrid)(Vyber, "Grd")
+                                    Cekej(Function() Prodane.Rows.Count = 1)
+                                    Prodane.Rows(0).Selected = True
+                                    Find(Of Ixleza.Controls.INumericEditor)(Vyber, "nmProcenta").Value = Procenta
+                                    Klik(Find(Of Control)(Vyber, "btnAdd"))
+                                    Klik(Find(Of Control)(Vyber, "BtnStorno"))
+                                End Sub)
+                        Dim Grd = Find(Of Core.IxleZaGrid)(Polozky, "Grd")
+                        Cekej(Function() Grd.Rows.Count = 1)
+                        Radky = {CDbl(Grd.Rows(0).Cells("Mnozstvi_Vydej").Value), CDbl(Grd.Rows(0).Cells("Cena_MJ_PoSleve").Value)}
+                        Klik(Find(Of Control)(Editor, "BtnStorno"))
+                    End Sub)
+        End Using
+        Value("DELETE FROM SKLAD_Produkty WHERE ID IN (@ID, " & Skupina & "); DELETE FROM DOKLADY_Prijemky WHERE ID=" & Vydejka, Produkt)
+        Assert.Empty(Shown)
+        Assert.Equal({-2.0, Cena}, Radky)
+        Assert.Equal(3, CInt(Value("SELECT ID_MJednotka FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", Dobropis)))
+        Assert.Equal(CDbl(Procenta), CDbl(Value("SELECT isnull(Sleva_Procenta,0) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", Dobropis)))
+        Assert.Equal(SDPH, Math.Round(CDbl(Value("SELECT Cena_Celkem_PoSleve + Cena_Celkem_DPH FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", Dobropis)), 2))
     End Sub
 End Class

@@ -29,7 +29,7 @@ Partial Public Class Vydejka
     Private Shared Function ZapsatOdstranene(ByVal Podminka As String, ByVal ID As Integer, ByVal Akce As DeletedItemAction, ByVal Mnozstvi As Object) As Integer
         Dim M As String = If(Mnozstvi Is Nothing, "Mnozstvi_Vydej", "@M")
         Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky_Storno (ID_PolozkaPuvodni, ID_Prijemka, ID_Doklad, ID_Produkt, ID_SkladKarta, ID_MJednotka, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Deleted_IDAction, Deleted_IDUzivatel, Deleted_Date) " &
-                                 "SELECT ID, ID_Prijemka, ID_Doklad, ID_Produkt, ID_SkladKarta, ID_MJ, " & M & ", Cena_MJ_Nakupni, Cena_MJ_PoSleve, " & M & " * Cena_MJ_PoSleve, @Akce, @Uzivatel, getdate() " &
+                                 "SELECT ID, ID_Prijemka, ID_Doklad, ID_Produkt, ID_SkladKarta, ID_MJednotka, " & M & ", Cena_MJ_Nakupni, Cena_MJ_PoSleve, " & M & " * Cena_MJ_PoSleve, @Akce, @Uzivatel, getdate() " &
                                  "FROM DOKLADY_Polozky WHERE " & Podminka, Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", ID)

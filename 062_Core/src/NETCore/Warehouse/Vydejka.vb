@@ -54,7 +54,7 @@ Public Class Vydejka
                                       Optional ByVal IDReklamace As Integer = -1, Optional ByVal IDOriginItem As Integer = -1, Optional ByVal IDVratka As Integer = -1, Optional ByVal IDVratkaPolozka As Integer = -1, Optional ByVal IDSklad As Integer = -1, Optional ByVal IDPozice As Integer = -1) As Integer
         Dim ID As Integer = [Shared].NETCore.Sklad.Vydejka.CreateItem(IDVydejka, IDProdukt, IDSkladKarta, IDMJ, Mnozstvi, Poznamka, CenaVydejni, PC, MOC, IDMenaCeny, SlevaProcenta, BezDPH, IDVyrobek, Zpracovat,
                                                                       IDObjednavka, IDPripad, IDObjednavkaPolozka, IDProdejce, IDParentItem, Negate, IDReklamace, IDOriginItem, IDVratka, IDVratkaPolozka, If(IDSklad > 0, IDSklad, Session.IDSklad))
-        If ID > 0 Then Database.Execute("UPDATE DOKLADY_Polozky SET ID_MJ=@MJ, Poznamka=@Poznamka, Cena_MJ_Nakupni=@Cena WHERE ID=@ID", "@MJ", IDMJ, "@Poznamka", Poznamka & "", "@Cena", CenaVydejni, "@ID", ID)
+        If ID > 0 Then Database.Execute("UPDATE DOKLADY_Polozky SET ID_MJednotka=@MJ, Poznamka=@Poznamka, Cena_MJ_Nakupni=@Cena WHERE ID=@ID", "@MJ", IDMJ, "@Poznamka", Poznamka & "", "@Cena", CenaVydejni, "@ID", ID)
         Return ID
     End Function
 

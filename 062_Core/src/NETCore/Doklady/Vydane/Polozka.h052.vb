@@ -79,8 +79,8 @@ Partial Public Class Polozka
     ''' </summary>
     Public Shared Function AddChainedItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal IDPolozka As Integer) As Integer
         Prikaz("DELETE FROM DOKLADY_Polozky WHERE ID_Polozka_Vazana=@P0", IDPolozka)
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_DruhPohybu, ID_Produkt, ID_MJ, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, ID_Polozka_Vazana) " &
-                                 "SELECT @Doklad, 1, 2, V.ID_Produkt_Vazany, P.ID_MJ, isnull(V.Mnozstvi,1) * isnull(P.Mnozstvi_Vydej,0), isnull(V.Cena,0), isnull(V.Cena,0), isnull(V.Cena,0) * isnull(V.Mnozstvi,1) * isnull(P.Mnozstvi_Vydej,0), 0, P.ID " &
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_DruhPohybu, ID_Produkt, ID_MJednotka, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, ID_Polozka_Vazana) " &
+                                 "SELECT @Doklad, 1, 2, V.ID_Produkt_Vazany, P.ID_MJednotka, isnull(V.Mnozstvi,1) * isnull(P.Mnozstvi_Vydej,0), isnull(V.Cena,0), isnull(V.Cena,0), isnull(V.Cena,0) * isnull(V.Mnozstvi,1) * isnull(P.Mnozstvi_Vydej,0), 0, P.ID " &
                                  "FROM DOKLADY_Polozky P JOIN SKLAD_Produkty_VazaneProdukty V ON V.ID_Produkt=P.ID_Produkt AND isnull(V.ID_Typ,0)=1 WHERE P.ID=@ID", Database.Connection)
         Dim n As Integer
         Try

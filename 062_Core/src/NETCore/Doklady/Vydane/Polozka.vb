@@ -49,7 +49,7 @@ Public Class Polozka
     End Function
 
     Public Shared Function IDMernaJednotka(ByVal ID As Integer) As Integer
-        Return Cislo("ID_MJ", ID)
+        Return Cislo("ID_MJednotka", ID)
     End Function
 
     Public Shared Function IDProdejce(ByVal ID As Integer) As Integer
@@ -88,7 +88,7 @@ Public Class Polozka
         Dim M As Double = If(Negate, -Math.Abs(Mnozstvi), Mnozstvi)
         Dim S As New Accounting.VAT.SazbaDPH With {.IDSazba = -1}
         If SDPH Then S = If(IDOriginItem > 0, New Accounting.VAT.SazbaDPH With {.IDSazba = Cislo("ID_DPH", IDOriginItem), .Sazba = Castka("DPHSazba", IDOriginItem)}, Produkty.Skupina.DPHSazba(Produkty.Produkt.IDSkupina(IDProdukt), -1))
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem, ID_Vratka, ID_VratkaPolozka, " &
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJednotka, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem, ID_Vratka, ID_VratkaPolozka, " &
                                  "Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, Cena_Celkem_PoSleve_Cizi, DPHSazba, ID_DPH, Cena_MJ_DPH, Cena_Celkem_DPH, Cena_Celkem_DPH_Cizi) " &
                                  "VALUES (@Doklad, 1, @Produkt, @Karta, @MJ, @M, @Sklad, @Cena, @PoSleve, @Celkem, @Sleva, @Poznamka, @Prodejce, @Reklamace, @Origin, @Vratka, @VratkaPolozka, @Cena, @PoSleve, @Celkem, @Sazba, @IDSazba, @DPH, @DPHCelkem, @DPHCelkem) SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
@@ -106,21 +106,30 @@ Public Class Polozka
 
     ''' <summary>
     ''' Zkopiruje polozku IDPolozka (v mnozstvi Mnozstvi, Negate zaporne) na vydejku IDVydejka pro
-    ''' doklad IDDoklad, s odkazem na reklamaci IDReklamace a puvodni polozku, se sazbou DPH a DPH
-    ''' puvodni polozky (i v cizi mene). Vraci ID nove polozky.
+    ''' doklad IDDoklad, s odkazem na reklamaci IDReklamace a puvodni polozku, se sazbou DPH puvodni
+    ''' polozky (i v cizi mene). Mnozstvi 0 je mnozstvi, ktere 052 frmVydejka_Editor u polozky uvadi:
+    ''' vydane bez toho, co uz bylo vraceno polozkami s ID_OriginItem. SlevaProcenta jine nez 0 zmeni
+    ''' cenu po sleve jako 038 Sklad.Vydejka.CreateItem (cena - cena / 100 * procenta), DPH a cenu v mene
+    ''' dokladu s ni, a zapise se do Sleva_Procenta. Vraci ID nove polozky.
     ''' </summary>
     Public Shared Function CopyItemOut(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDPolozka As Integer, ByVal IDDoklad As Integer, ByVal Negate As Boolean, ByVal IDVydejka As Integer,
                                        ByVal Zpracovat As Boolean, ByVal SlevaProcenta As Double, ByVal IDProdejce As Integer, ByVal IDReklamace As Integer, ByVal Mnozstvi As Double) As Integer
+        If Mnozstvi = 0 Then
+            Mnozstvi = Database.cSysnum(Database.Scalar("SELECT isnull(Mnozstvi_Vydej,0) - isnull((SELECT sum(abs(Mnozstvi_Vydej)) FROM DOKLADY_Polozky WHERE ID_OriginItem=@ID AND Mnozstvi_Vydej < 0),0) " &
+                                                        "FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", IDPolozka) & "")
+        End If
         Dim M As Double = If(Negate, -Math.Abs(Mnozstvi), Mnozstvi)
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Prijemka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem, " &
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Prijemka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJednotka, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Sleva_Procenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem, " &
                                  "Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, Cena_Celkem_PoSleve_Cizi, DPHSazba, ID_DPH, Cena_MJ_DPH, Cena_Celkem_DPH, Cena_Celkem_DPH_Cizi) " &
-                                 "SELECT @Doklad, @Vydejka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, @M, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, @M * Cena_MJ_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, @Reklamace, ID, " &
-                                 "Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, @M * Cena_MJ_PoSleve_Cizi, DPHSazba, ID_DPH, Cena_MJ_DPH, @M * Cena_MJ_DPH, @M * Cena_MJ_PoSleve_Cizi * DPHSazba / 100 " &
+                                 "SELECT @Doklad, @Vydejka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJednotka, @M, Cena_MJ_Nakupni, Cena_MJ, @K * Cena_MJ_PoSleve, @M * @K * Cena_MJ_PoSleve, CASE WHEN @Sleva = 0 THEN Sleva_Procenta ELSE @Sleva END, Poznamka, ID_Prodejce, @Reklamace, ID, " &
+                                 "Cena_MJ_Cizi, @K * Cena_MJ_PoSleve_Cizi, @M * @K * Cena_MJ_PoSleve_Cizi, DPHSazba, ID_DPH, @K * Cena_MJ_DPH, @M * @K * Cena_MJ_DPH, @M * @K * Cena_MJ_PoSleve_Cizi * DPHSazba / 100 " &
                                  "FROM DOKLADY_Polozky WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@Doklad", IDDoklad)
             cm.Parameters.AddWithValue("@Vydejka", IDVydejka)
             cm.Parameters.AddWithValue("@M", M)
+            cm.Parameters.AddWithValue("@K", 1 - SlevaProcenta / 100)
+            cm.Parameters.AddWithValue("@Sleva", SlevaProcenta)
             cm.Parameters.AddWithValue("@Reklamace", IDReklamace)
             cm.Parameters.AddWithValue("@ID", IDPolozka)
             Return CInt(Val(cm.ExecuteScalar & ""))
@@ -131,13 +140,10 @@ Public Class Polozka
 
     ''' <summary>
     ''' Zkopiruje polozku IDPolozka na doklad IDDoklad (dobropis, 052 Add_Polozka_Dobropis_Editor) bez
-    ''' vydejky; Mnozstvi 0 je cele mnozstvi puvodni polozky.
+    ''' vydejky; Mnozstvi 0 je mnozstvi polozky dosud nevracene.
     ''' </summary>
     Public Shared Function CopyItemOut(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDPolozka As Integer, ByVal IDDoklad As Integer, ByVal Negate As Boolean,
                                        ByVal SlevaProcenta As Double, ByVal IDProdejce As Integer, ByVal IDReklamace As Integer, ByVal Mnozstvi As Double) As Integer
-        If Mnozstvi = 0 Then
-            Mnozstvi = Val(Database.Scalar("SELECT Mnozstvi_Vydej FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", IDPolozka) & "")
-        End If
         Return CopyItemOut(Session, IDPolozka, IDDoklad, Negate, -1, False, SlevaProcenta, IDProdejce, IDReklamace, Mnozstvi)
     End Function
 
@@ -146,8 +152,8 @@ Public Class Polozka
     ''' IDDoklad v mnozstvi 1 s castkou Castka, s odkazem na puvodni polozku IDOriginItem. Vraci ID polozky.
     ''' </summary>
     Public Shared Function CreateItemPriceCorrection(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Castka As Double, ByVal IDOriginItem As Integer) As Integer
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_MJ, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Poznamka, ID_OriginItem) " &
-                                 "SELECT @Doklad, @Typ, ID_Produkt, ID_MJ, 1, @Castka, @Castka, @Castka, Poznamka, ID FROM DOKLADY_Polozky WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_MJednotka, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Poznamka, ID_OriginItem) " &
+                                 "SELECT @Doklad, @Typ, ID_Produkt, ID_MJednotka, 1, @Castka, @Castka, @Castka, Poznamka, ID FROM DOKLADY_Polozky WHERE ID=@ID; SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@Doklad", IDDoklad)
             cm.Parameters.AddWithValue("@Typ", CInt(Enums.TypPolozky.Korekce))
