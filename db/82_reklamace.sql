@@ -284,7 +284,7 @@ CREATE TABLE VRACENKY_Soupisy_Polozky (
 GO
 
 -- Document items that claims and returns credit or take back (Core Doklady.Vydane.Polozka).
-ALTER TABLE DOKLADY_Polozky ADD SlevaProcenta float NULL, ID_Prodejce int NULL, ID_Reklamace int NULL, ID_OriginItem int NULL, ID_Vratka int NULL, ID_VratkaPolozka int NULL
+ALTER TABLE DOKLADY_Polozky ADD ID_Prodejce int NULL, ID_Reklamace int NULL, ID_OriginItem int NULL, ID_Vratka int NULL, ID_VratkaPolozka int NULL
 GO
 -- Credit notes (Core Doklady.Vydane.Doklad.Create) and the document contents (UniversalController);
 -- the sending date is in 77, the transport groups' Zakazat in 76.

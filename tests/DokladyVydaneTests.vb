@@ -16,6 +16,7 @@ Public Class DokladyVydaneTests
     Private ReadOnly Shown As New List(Of String)
     Private ReadOnly Watch As New Timer With {.Interval = 100}
     Private Report As Integer = -1
+    Private ReadOnly Produkty As New List(Of Integer)
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
@@ -43,6 +44,7 @@ Public Class DokladyVydaneTests
         Value("DELETE FROM DOKLADY_CustomInfo WHERE ID_Doklad IN " & Doklady)
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt=" & Partner)
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=" & Partner)
+        Produkty.ForEach(Sub(x) Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID", x))
         Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", Report)
     End Sub
 
@@ -350,9 +352,7 @@ Public Class DokladyVydaneTests
     ''' </summary>
     <Fact>
     Public Sub CreateDobropis_TheCreditNoteOpensInItsPeriodWithTheInvoicesVAT()
-        Dim Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_SazbaDPH) VALUES (1, N'T052E-DPH', 1) SELECT SCOPE_IDENTITY()"))
-        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, @ID, N'T052E-DPH') SELECT SCOPE_IDENTITY()", Skupina))
-        Dim ID = Faktura("T052E-12", Produkt)
+        Dim ID = Faktura("T052E-12", ProduktSDPH())
         Dim Obdobi As String = Nothing, Rozpis As String = Nothing
         Assert.Equal(363.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
         MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
@@ -367,17 +367,69 @@ Public Class DokladyVydaneTests
                 Dialogy(Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Core.IxleZaGrid)(F, "Grd"), {New DataGridViewCellEventArgs(0, R.Index)}),
                         Sub(Editor)
                             Obdobi = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Editor, "CboMesic").Value & "/" & Find(Of Ixleza.Controls.INumericEditor)(Editor, "nm_Rok").Value
-                            Dim P = Find(Of IxleZa.Vydej.Rozpis_DPH)(Editor, "Rozpis_DPH1")
-                            Rozpis = Replace(Find(Of Control)(P, "nm_Castka_kUhrade").Text, " ", "") & String.Concat(Find(Of Core.IxleZaGrid)(P, "Grd").Rows.Cast(Of UltraGridRow).Select(Function(x) " | " & String.Join(" ", {"Sazba", "Zaklad", "Dan"}.Select(Function(c) CDbl(x.Cells(c).Value)))))
+                            Rozpis = RozpisDPH(Editor)
                             Klik(Find(Of Control)(Editor, "BtnStorno"))
                         End Sub)
             Finally
                 Core.[Shared].ErrorHandler.IsUiEnabled = False
             End Try
         End Using
-        Value("DELETE FROM SKLAD_Produkty WHERE ID IN (@ID, " & Skupina & ")", Produkt)
         Assert.Empty(Shown)
         Assert.Equal(Now.Month & "/" & Now.Year, Obdobi)
         Assert.Equal("-363,00 | 21 -300 -63", Rozpis)
+    End Sub
+
+    ''' <summary>A product of a group at the 21 % rate (ID_SazbaDPH 1); Dispose deletes both.</summary>
+    Private Function ProduktSDPH() As Integer
+        Dim Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_SazbaDPH) VALUES (1, N'T052E-DPH', 1) SELECT SCOPE_IDENTITY()"))
+        Produkty.AddRange({Skupina, CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, @ID, N'T052E-DPH') SELECT SCOPE_IDENTITY()", Skupina))})
+        Return Produkty.Last
+    End Function
+
+    ''' <summary>The invoice editor's amounts panel: the amount to pay, then each VAT row's rate, base and VAT.</summary>
+    Private Shared Function RozpisDPH(Editor As Form) As String
+        Dim P = Find(Of IxleZa.Vydej.Rozpis_DPH)(Editor, "Rozpis_DPH1")
+        Return Replace(Find(Of Control)(P, "nm_Castka_kUhrade").Text, " ", "") & String.Concat(Find(Of Core.IxleZaGrid)(P, "Grd").Rows.Cast(Of UltraGridRow).Select(Function(x) " | " & String.Join(" ", {"Sazba", "Zaklad", "Dan"}.Select(Function(c) CDbl(x.Cells(c).Value)))))
+    End Function
+
+    ''' <summary>
+    ''' The items tool VypocetCenyUprava (frmUpdatePrice) of the invoice editor opened from the list:
+    ''' 10 % off the usual price of all items, on an item of 2 x 150 at 21 %, gives the item its VAT and
+    ''' its document-currency amounts: the amounts panel shows 270 + 56,70 = 326,70 in both currencies,
+    ''' and the item's editor the discount 10.
+    ''' </summary>
+    <Fact>
+    Public Sub VypocetCenyUprava_TheDiscountedItemKeepsItsVATAndItsDiscount()
+        Dim ID = Faktura("T052E-13", ProduktSDPH())
+        Dim Rozpis As String = Nothing, Cizi As String = Nothing, Sleva As Object = Nothing
+        MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
+        Application.DoEvents()
+        Using F = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
+            Dim R = Najit(F, "T052E-13")
+            Dialogy(Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Core.IxleZaGrid)(F, "Grd"), {New DataGridViewCellEventArgs(0, R.Index)}),
+                    Sub(Editor)
+                        Dim Polozky = Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(Editor, "Synaptic_Vydej_Polozky1")
+                        VydejkaEditorTests.ClickTool(Polozky, "VypocetCenyUprava")
+                        Rozpis = RozpisDPH(Editor)
+                        Cizi = Find(Of Control)(Editor, "nm_Castka_sDPH_Cizi").Text
+                        Find(Of Core.IxleZaGrid)(Polozky, "Grd").Rows(0).Selected = True
+                        VydejkaEditorTests.ClickTool(Polozky, "Edit")
+                        Klik(Find(Of Control)(Editor, "BtnStorno"))
+                    End Sub,
+                    Sub(Dlg)
+                        Find(Of RadioButton)(Dlg, "optVse").Checked = True
+                        Find(Of RadioButton)(Dlg, "OptBeznaCena").Checked = True
+                        Find(Of Ixleza.Controls.INumericEditor)(Dlg, "nmProcento").Value = 10
+                        Klik(Find(Of Control)(Dlg, "btnStart"))
+                    End Sub,
+                    Sub(Polozka)
+                        Sleva = Find(Of Ixleza.Controls.INumericEditor)(Polozka, "nmeSlevaProc").Value
+                        Polozka.Close()
+                    End Sub)
+        End Using
+        Assert.Empty(Shown)
+        Assert.Equal("326,70 | 21 270 56,7", Rozpis)
+        Assert.Equal("326,70", Replace(Cizi, " ", ""))
+        Assert.Equal(10.0, CDbl(Sleva))
     End Sub
 End Class

@@ -34,6 +34,7 @@ Public Class VydejkyTests
         For Each K In Karty
             Value("DELETE FROM DOKLADY_Prijemky WHERE ID IN (SELECT ID_Prijemka FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID)", K)
             Value("DELETE FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID", K)
+            Value("DELETE FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=(SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@ID)", K)
             Value("DELETE FROM SKLAD_Produkty WHERE ID=(SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@ID)", K)
             Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", K)
         Next
@@ -42,6 +43,7 @@ Public Class VydejkyTests
         Value("DELETE FROM DOKLADY WHERE Cislo_Dokladu LIKE N'T052B-%'")
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy=N'T052D odběratel')")
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy=N'T052D odběratel'")
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'T052D-DPH'")
         Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100045021")
         Value("UPDATE UZIVATELE SET Is_Pokladna=NULL WHERE ID=1")
     End Sub
@@ -337,6 +339,33 @@ Public Class VydejkyTests
         Dim ID = VydejkaOdberatele()
         Assert.Equal(1, Fakturovat(ID))
         Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID AND ID_Doklad=-1", ID)))
+    End Sub
+
+    ''' <summary>
+    ''' The list's tool ZmenitOdberatele (frmZmenaOdberatele) with its prices ticked gives a note of
+    ''' two items (2 pieces, 21 %) the new customer, their payment method (2) and the selling price of
+    ''' their price level 1 (80, not the base level's 100) with VAT: 2 x 160 + 2 x 33,60 in both currencies.
+    ''' </summary>
+    <Fact>
+    Public Sub VYDEJKY_ZmenitOdberatele_GivesTheNoteTheCustomersPricesAndPaymentMethod()
+        Dim K1 = Karta("T052D-Z1", 6), K2 = Karta("T052D-Z2", 6)
+        Dim Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_SazbaDPH) VALUES (1, N'T052D-DPH', 1) SELECT SCOPE_IDENTITY()"))
+        Value("UPDATE SKLAD_Produkty SET ID_Parent=@ID WHERE Kod_Zbozi LIKE N'T052D-Z_'", Skupina)
+        Dim ID = Vydejka(K1, K2)
+        Dim Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, CenovaSkupina, VychoziFormaUhrady) VALUES (N'T052B odběratel', 1, 2) SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_Produkty_Ceny (ID_Produkt, ID_Hladina, Cena_Prodejni) SELECT ID_Produkt, 0, 100 FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", ID)
+        Value("INSERT INTO SKLAD_Produkty_Ceny (ID_Produkt, ID_Hladina, Cena_Prodejni) SELECT ID_Produkt, 1, 80 FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", ID)
+        Using F = OpenVydejky()
+            Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(F, "Grd").Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = ID).Selected = True
+            Dialogy(Sub() VydejkaEditorTests.ClickTool(Find(Of IxleZa.Vydej.ctlVydejky)(F, "AX_Seznam_Vydejky1"), "ZmenitOdberatele"),
+                    Sub(Dlg)
+                        Find(Of Ixleza.Partneri.ctlPartner)(Dlg, "AX_Zakaznik1").IDKontakt = Odberatel
+                        Find(Of CheckBox)(Dlg, "chkUpdatePrices").Checked = True
+                        Klik(Find(Of Control)(Dlg, "BtnOK"))
+                    End Sub)
+        End Using
+        Assert.Equal({Odberatel, 2}, {Core.NETCore.Warehouse.Vydejka.IDOdberatel(ID), CInt(Value("SELECT ID_FormaUhrady FROM DOKLADY_Prijemky WHERE ID=@ID", ID))})
+        Assert.Equal({320.0, 67.2, 320.0, 67.2}, {"Cena_Celkem_PoSleve", "Cena_Celkem_DPH", "Cena_Celkem_PoSleve_Cizi", "Cena_Celkem_DPH_Cizi"}.Select(Function(c) Math.Round(CDbl(Value("SELECT sum(" & c & ") FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", ID)), 2)))
     End Sub
 #End Region
 End Class

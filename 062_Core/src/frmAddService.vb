@@ -41,7 +41,7 @@ Public Class frmAddService
     Public Function Ulozit(ByVal ID As Integer, ByVal Typ As DocumentType) As Integer
         If Sluzba.IDSluzba < 1 Then Return -1
         Dim Sloupec As String = If(Typ = DocumentType.Vydejka, "ID_Prijemka", "ID_Doklad")
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (" & Sloupec & ", ID_Typ, ID_DruhPohybu, ID_Produkt, ID_MJ, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta) " &
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (" & Sloupec & ", ID_Typ, ID_DruhPohybu, ID_Produkt, ID_MJ, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Sleva_Procenta) " &
                                  "SELECT @ID, 2, 2, ID, ID_MJ_Zakladni, @M, @Cena, @Cena, @M * @Cena, 0 FROM SKLAD_Produkty WHERE ID=@Sluzba; SELECT SCOPE_IDENTITY()", NETCore.Database.Connection)
         Try
             cm.Parameters.AddWithValue("@ID", ID)

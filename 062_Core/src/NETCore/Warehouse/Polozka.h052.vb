@@ -4,13 +4,13 @@ Namespace NETCore.Warehouse
 Partial Public Class Polozka
 
     ''' <summary>
-    ''' Nova cena polozky ID se slevou Procento: z bezne ceny polozky (Cena_MJ), s ZBezneCeny, jinak
-    ''' z ceny, ktera uz na dokladu je (Cena_MJ_PoSleve). Castka celkem se prepocte s mnozstvim.
+    ''' Nova cena polozky ID se slevou Procento (Sleva_Procenta): z bezne ceny polozky (Cena_MJ), s
+    ''' ZBezneCeny, jinak z ceny, ktera uz na dokladu je (Cena_MJ_PoSleve). Castky celkem, DPH a ceny
+    ''' v mene dokladu se prepoctou (Doklady.Vydane.Polozka.PrepocetCastekPolozky).
     ''' </summary>
     Public Shared Sub UpdateCastka_Vydej(ByVal ID As Integer, ByVal Procento As Double, ByVal ZBezneCeny As Boolean)
         Dim Zaklad As String = If(ZBezneCeny, "isnull(Cena_MJ,0)", "isnull(Cena_MJ_PoSleve,0)")
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET SlevaProcenta=@P, Cena_MJ_PoSleve=" & Zaklad & " * (100 - @P) / 100, " &
-                                 "Cena_Celkem_PoSleve=isnull(Mnozstvi_Vydej,0) * " & Zaklad & " * (100 - @P) / 100 WHERE ID=@ID", Database.Connection)
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET Sleva_Procenta=@P, Cena_MJ_PoSleve=" & Zaklad & " * (100 - @P) / 100 WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@P", Procento)
             cm.Parameters.AddWithValue("@ID", ID)
@@ -18,6 +18,7 @@ Partial Public Class Polozka
         Finally
             Database.Close(cm)
         End Try
+        Doklady.Vydane.Polozka.PrepocetCastekPolozky(ID, True)
     End Sub
 
     ''' <summary>Skladova karta polozky (DOKLADY_Polozky.ID_SkladKarta).</summary>

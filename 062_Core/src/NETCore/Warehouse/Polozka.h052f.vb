@@ -7,13 +7,11 @@ Partial Public Class Polozka
     End Function
 
     ''' <summary>
-    ''' Nova jednotkova cena polozky ID: Cena v zakladni a CenaCizi v cizi mene, se slevou Procento;
-    ''' castky celkem se prepoctou s vydanym mnozstvim.
+    ''' Nova jednotkova cena polozky ID: Cena v zakladni a CenaCizi v cizi mene, se slevou Procento
+    ''' (Sleva_Procenta); castky celkem a DPH se prepoctou s vydanym mnozstvim (Doklady.Vydane.Polozka.PrepocetCastekPolozky).
     ''' </summary>
     Public Shared Sub UpdateCastka_Vydej(ByVal ID As Integer, ByVal Cena As Double, ByVal CenaCizi As Double, ByVal Procento As Double)
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET SlevaProcenta=@P, Cena_MJ=@C, Cena_MJ_Cizi=@CC, Cena_MJ_PoSleve=@C * (100 - @P) / 100, Cena_MJ_PoSleve_Cizi=@CC * (100 - @P) / 100, " &
-                                 "Cena_Celkem=isnull(Mnozstvi_Vydej,0) * @C, Cena_Celkem_Cizi=isnull(Mnozstvi_Vydej,0) * @CC, " &
-                                 "Cena_Celkem_PoSleve=isnull(Mnozstvi_Vydej,0) * @C * (100 - @P) / 100, Cena_Celkem_PoSleve_Cizi=isnull(Mnozstvi_Vydej,0) * @CC * (100 - @P) / 100 WHERE ID=@ID", Database.Connection)
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET Sleva_Procenta=@P, Cena_MJ=@C, Cena_MJ_Cizi=@CC, Cena_MJ_PoSleve=@C * (100 - @P) / 100, Cena_MJ_PoSleve_Cizi=@CC * (100 - @P) / 100 WHERE ID=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@P", Procento)
             cm.Parameters.AddWithValue("@C", Cena)
@@ -23,6 +21,7 @@ Partial Public Class Polozka
         Finally
             Database.Close(cm)
         End Try
+        Doklady.Vydane.Polozka.PrepocetCastekPolozky(ID, False)
     End Sub
 
     ''' <summary>Polozka zpetneho listu, z niz polozka ID vznikla (DOKLADY_Polozky.ID_VratkaPolozka); -1 zadna.</summary>

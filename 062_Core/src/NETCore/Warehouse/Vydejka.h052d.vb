@@ -23,8 +23,8 @@ Partial Public Class Vydejka
         If Not StornoValidation(ID) Then Return -1
         Dim IDStorno As Integer = Create(Session, IDOdberatel(ID), IDPrijemce(ID), Enums.DruhVydeje.BeznyVydej, IDSklad(ID), False, -1)
         If IDStorno < 1 Then Return -1
-        Prikaz("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi, Mnozstvi_Vydej, Cena_MJ, Cena_Celkem, Cena_Celkem_PoSleve) " &
-               "SELECT @P0, ID_Produkt, ID_SkladKarta, ID_MJ, -Mnozstvi, -Mnozstvi_Vydej, Cena_MJ, -Cena_Celkem, -Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID_Prijemka=@P1", IDStorno, ID)
+        Prikaz("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ, Cena_Celkem, Cena_Celkem_PoSleve) " &
+               "SELECT @P0, ID_Produkt, ID_SkladKarta, ID_MJ, -Mnozstvi_Vydej, Cena_MJ, -Cena_Celkem, -Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID_Prijemka=@P1", IDStorno, ID)
         Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@P0 AND P.ID_SkladKarta=SKLAD_Karty.ID),0) " &
                "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0)", ID)
         Prikaz("UPDATE DOKLADY_Prijemky SET StornoDocument=1 WHERE ID=@P0", IDStorno)
@@ -67,9 +67,9 @@ Partial Public Class Vydejka
         End Set
     End Property
 
-    ''' <summary>Forma uhrady a doprava odberatele IDPartner do vydejky ID (jeho karta, SYSTEM_Kontakty).</summary>
+    ''' <summary>Odberatel IDPartner a jeho forma uhrady (Partner.FormaUhrady, VychoziFormaUhrady jeho karty) do vydejky ID.</summary>
     Public Shared Sub ImportInfoOdberatel(ByVal ID As Integer, ByVal IDPartner As Integer)
-        Prikaz("UPDATE DOKLADY_Prijemky SET ID_Dodavatel=@P1, ID_FormaUhrady=isnull((SELECT ID_FormaUhrady FROM SYSTEM_Kontakty WHERE ID=@P1), ID_FormaUhrady) WHERE ID=@P0", ID, IDPartner)
+        Prikaz("UPDATE DOKLADY_Prijemky SET ID_Dodavatel=@P1, ID_FormaUhrady=@P2 WHERE ID=@P0", ID, IDPartner, CInt(Partneri.Partner.FormaUhrady(IDPartner)))
     End Sub
 
     ''' <summary>Prijemce IDPartner do vydejky ID.</summary>
@@ -77,10 +77,19 @@ Partial Public Class Vydejka
         Prikaz("UPDATE DOKLADY_Prijemky SET ID_Prijemce=@P1 WHERE ID=@P0", ID, IDPartner)
     End Sub
 
-    ''' <summary>Ceny polozek vydejky ID z prodejnich cen skladovych karet (Cena_Prodejni) po zmene odberatele.</summary>
+    ''' <summary>
+    ''' Ceny polozek vydejky ID po zmene odberatele: prodejni cena produktu karty polozky (SKLAD_Produkty_Ceny)
+    ''' v cenove hladine odberatele vydejky (bez ni zakladni 0) a v jeho cenove oblasti, bez slevy; polozka
+    ''' bez takove ceny cenu ponecha. Castky, DPH a ceny v mene dokladu se prepoctou s vydanym mnozstvim.
+    ''' </summary>
     Public Shared Sub UpdateItemsPrice(ByVal ID As Integer)
-        Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ=isnull((SELECT TOP 1 C.Cena_Prodejni FROM SKLAD_Karty K JOIN SKLAD_Produkty_Ceny C ON C.ID_Produkt=K.ID_Produkt WHERE K.ID=DOKLADY_Polozky.ID_SkladKarta), Cena_MJ) WHERE ID_Prijemka=@P0", ID)
-        Prikaz("UPDATE DOKLADY_Polozky SET Cena_Celkem=Cena_MJ*Mnozstvi, Cena_Celkem_PoSleve=Cena_MJ*Mnozstvi WHERE ID_Prijemka=@P0", ID)
+        Dim IDPartner As Integer = IDOdberatel(ID)
+        Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ=isnull((SELECT TOP 1 C.Cena_Prodejni FROM SKLAD_Karty K JOIN SKLAD_Produkty_Ceny C ON C.ID_Produkt=K.ID_Produkt WHERE K.ID=DOKLADY_Polozky.ID_SkladKarta " &
+               "AND C.ID_Hladina=@P1 AND isnull(C.ID_Area,-1)=@P2), Cena_MJ) WHERE ID_Prijemka=@P0", ID, Partneri.Partner.CenovaHladina(IDPartner), Partneri.Partner.CenovaOblast(IDPartner))
+        Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ_PoSleve=Cena_MJ, Sleva_Procenta=0 WHERE ID_Prijemka=@P0", ID)
+        For Each Polozka As DataRow In Database.Tabulka("SELECT ID FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", "@ID", ID).Rows
+            Doklady.Vydane.Polozka.PrepocetCastekPolozky(CInt(Polozka("ID")), True)
+        Next
     End Sub
 
     ''' <summary>Puvodni (vydany) doklad prvni polozky vydejky ID (DOKLADY_Polozky.ID_Doklad_2); -1 zadny.</summary>

@@ -191,7 +191,7 @@ Partial Public Class Doklad
         ZalozitCustomInfo(NoveID)
         If Polozky Then
             ' Sloupce polozky, jak je ctou obrazovky dokladu: jednotkove udaje a sazba DPH stejne, mnozstvi a castky (i DPH a cizi mena) s Negate zaporne.
-            Dim Stejne As String = "ID_Typ, ID_DruhPohybu, ID_Produkt, ID_SkladKarta, ID_MJ, ID_MJednotka, Nazev_2, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_Cizi, Cena_MJ_PoSleve, Cena_MJ_PoSleve_Cizi, Cena_MJ_DPH, DPHSazba, ID_DPH, Kurz, SlevaProcenta, Sleva_Procenta, Poznamka, ID_Prodejce"
+            Dim Stejne As String = "ID_Typ, ID_DruhPohybu, ID_Produkt, ID_SkladKarta, ID_MJ, ID_MJednotka, Nazev_2, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_Cizi, Cena_MJ_PoSleve, Cena_MJ_PoSleve_Cizi, Cena_MJ_DPH, DPHSazba, ID_DPH, Kurz, Sleva_Procenta, Poznamka, ID_Prodejce"
             Dim Zaporne() As String = {"Mnozstvi_Vydej", "Cena_Celkem", "Cena_Celkem_Cizi", "Cena_Celkem_PoSleve", "Cena_Celkem_PoSleve_Cizi", "Cena_Celkem_DPH", "Cena_Celkem_DPH_Cizi", "Sleva_Castka", "Sleva_Castka_Cizi"}
             Dim Znamenko As String = If(Negate, "-1", "1")
             cm = New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, " & Stejne & ", " & String.Join(", ", Zaporne) & ", ID_OriginItem) " &

@@ -79,7 +79,7 @@ Partial Public Class Polozka
     ''' </summary>
     Public Shared Function AddChainedItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal IDPolozka As Integer) As Integer
         Prikaz("DELETE FROM DOKLADY_Polozky WHERE ID_Polozka_Vazana=@P0", IDPolozka)
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_DruhPohybu, ID_Produkt, ID_MJ, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, ID_Polozka_Vazana) " &
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_DruhPohybu, ID_Produkt, ID_MJ, Mnozstvi_Vydej, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Sleva_Procenta, ID_Polozka_Vazana) " &
                                  "SELECT @Doklad, 1, 2, V.ID_Produkt_Vazany, P.ID_MJ, isnull(V.Mnozstvi,1) * isnull(P.Mnozstvi_Vydej,0), isnull(V.Cena,0), isnull(V.Cena,0), isnull(V.Cena,0) * isnull(V.Mnozstvi,1) * isnull(P.Mnozstvi_Vydej,0), 0, P.ID " &
                                  "FROM DOKLADY_Polozky P JOIN SKLAD_Produkty_VazaneProdukty V ON V.ID_Produkt=P.ID_Produkt AND isnull(V.ID_Typ,0)=1 WHERE P.ID=@ID", Database.Connection)
         Dim n As Integer
@@ -105,13 +105,37 @@ Partial Public Class Polozka
     End Function
 
     ''' <summary>
+    ''' Castky polozky ID z jejich jednotkovych cen, jak je 038 Sklad.Vydejka.CreateItem pise nove
+    ''' polozce: s CiziKurzem nejprve ceny za MJ v mene dokladu (_Cizi) z cen v zakladni mene kurzem
+    ''' polozky (Kurz, bez kurzu 1; deli se, s RateDivide nasobi), pak v obou menach s vydanym
+    ''' mnozstvim castky celkem pred slevou a po sleve, sleva castkou a DPH sazby polozky (DPHSazba)
+    ''' za MJ (zakladni mena) a celkem.
+    ''' </summary>
+    Public Shared Sub PrepocetCastekPolozky(ByVal ID As Integer, ByVal CiziKurzem As Boolean)
+        If CiziKurzem Then
+            Dim Kurz As String = If(Core.Setting.SettingForMenaKurz.RateDivide, " * ", " / ") & "CASE WHEN isnull(Kurz,0)=0 THEN 1 ELSE Kurz END"
+            Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ_Cizi=isnull(Cena_MJ,0)" & Kurz & ", Cena_MJ_PoSleve_Cizi=isnull(Cena_MJ_PoSleve,0)" & Kurz & " WHERE ID=@P0", ID)
+        End If
+        Dim Sloupce As New List(Of String) From {"Cena_MJ_DPH=isnull(Cena_MJ_PoSleve,0) * isnull(DPHSazba,0) / 100"}
+        For Each Mena As String In {"", "_Cizi"}
+            Dim Cena As String = "isnull(Cena_MJ" & Mena & ",0)", PoSleve As String = "isnull(Cena_MJ_PoSleve" & Mena & ",0)"
+            Sloupce.Add("Cena_Celkem" & Mena & "=isnull(Mnozstvi_Vydej,0) * " & Cena)
+            Sloupce.Add("Cena_Celkem_PoSleve" & Mena & "=isnull(Mnozstvi_Vydej,0) * " & PoSleve)
+            Sloupce.Add("Sleva_Castka" & Mena & "=isnull(Mnozstvi_Vydej,0) * (" & Cena & " - " & PoSleve & ")")
+            Sloupce.Add("Cena_Celkem_DPH" & Mena & "=isnull(Mnozstvi_Vydej,0) * " & PoSleve & " * isnull(DPHSazba,0) / 100")
+        Next
+        Prikaz("UPDATE DOKLADY_Polozky SET " & String.Join(", ", Sloupce) & " WHERE ID=@P0", ID)
+    End Sub
+
+    ''' <summary>
     ''' Prodejni cena polozky ID jako prirazka Prirazka % k nakupni cene: s ZCenikove k cenikove
-    ''' nakupni cene (Cena_Nakup_MJ), jinak ke skladove (Cena_MJ_Nakupni); sleva se nuluje.
+    ''' nakupni cene (Cena_Nakup_MJ), jinak ke skladove (Cena_MJ_Nakupni); sleva se nuluje. Castky,
+    ''' DPH a ceny v mene dokladu se prepoctou (PrepocetCastekPolozky).
     ''' </summary>
     Public Shared Sub UpdateCustomerPrice(ByVal ID As Integer, ByVal Prirazka As Double, ByVal ZCenikove As Boolean)
         Dim Zaklad As String = If(ZCenikove, "isnull(Cena_Nakup_MJ,0)", "isnull(Cena_MJ_Nakupni,0)")
-        Prikaz("UPDATE DOKLADY_Polozky SET SlevaProcenta=0, Cena_MJ=" & Zaklad & " * (100 + @P1) / 100, Cena_MJ_PoSleve=" & Zaklad & " * (100 + @P1) / 100, " &
-               "Cena_Celkem_PoSleve=isnull(Mnozstvi_Vydej,0) * " & Zaklad & " * (100 + @P1) / 100 WHERE ID=@P0", ID, Prirazka)
+        Prikaz("UPDATE DOKLADY_Polozky SET Sleva_Procenta=0, Cena_MJ=" & Zaklad & " * (100 + @P1) / 100, Cena_MJ_PoSleve=" & Zaklad & " * (100 + @P1) / 100 WHERE ID=@P0", ID, Prirazka)
+        PrepocetCastekPolozky(ID, True)
         Dim IDDokladu As Integer = IDDoklad(ID)
         If IDDokladu > 0 Then Doklad.PrepocetDokladu(IDDokladu)
     End Sub

@@ -72,7 +72,7 @@ Public Class Polozka
     End Function
 
     Public Shared Function SlevaProcenta(ByVal ID As Integer) As Double
-        Return Castka("SlevaProcenta", ID)
+        Return Castka("Sleva_Procenta", ID)
     End Function
 
     ''' <summary>
@@ -88,7 +88,7 @@ Public Class Polozka
         Dim M As Double = If(Negate, -Math.Abs(Mnozstvi), Mnozstvi)
         Dim S As New Accounting.VAT.SazbaDPH With {.IDSazba = -1}
         If SDPH Then S = If(IDOriginItem > 0, New Accounting.VAT.SazbaDPH With {.IDSazba = Cislo("ID_DPH", IDOriginItem), .Sazba = Castka("DPHSazba", IDOriginItem)}, Produkty.Skupina.DPHSazba(Produkty.Produkt.IDSkupina(IDProdukt), -1))
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, SlevaProcenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem, ID_Vratka, ID_VratkaPolozka, " &
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Sleva_Procenta, Poznamka, ID_Prodejce, ID_Reklamace, ID_OriginItem, ID_Vratka, ID_VratkaPolozka, " &
                                  "Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, Cena_Celkem_PoSleve_Cizi, DPHSazba, ID_DPH, Cena_MJ_DPH, Cena_Celkem_DPH, Cena_Celkem_DPH_Cizi) " &
                                  "VALUES (@Doklad, 1, @Produkt, @Karta, @MJ, @M, @Sklad, @Cena, @PoSleve, @Celkem, @Sleva, @Poznamka, @Prodejce, @Reklamace, @Origin, @Vratka, @VratkaPolozka, @Cena, @PoSleve, @Celkem, @Sazba, @IDSazba, @DPH, @DPHCelkem, @DPHCelkem) SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
