@@ -13,7 +13,8 @@ ALTER TABLE DOKLADY_Polozky ADD
 GO
 ALTER TABLE MAJETEK ADD Prislusenstvi nvarchar(400) NULL
 GO
--- The VAT rate a new item starts with (038 SettingForSkladProdukty.KartaProduktuDPHSazba, SET_ID 17):
--- the basic rate (GLOBAL_DPH_Sazby 1).
-INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (17, N'1')
+-- The VAT rates a new item starts with (038 SettingForSkladProdukty.KartaProduktuDPHSazba, SET_ID 17, and
+-- the service card's KartaSluzbyDPHSazba, SET_ID 18, which 052's new discount item reads): the basic
+-- rate (GLOBAL_DPH_Sazby 1).
+INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (17, N'1'), (18, N'1')
 GO

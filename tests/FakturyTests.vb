@@ -254,6 +254,71 @@ Public Class FakturyTests
         Assert.Empty(Shown)
     End Sub
 
+    ''' <summary>
+    ''' The item list's tool Sleva in the invoice editor (a new discount item, Add_Polozka_Sleva, at the
+    ''' service card's VAT rate): 50 off is saved as an item of -50 at the customer's 21 %, and the
+    ''' invoice (250 without VAT) saved with OK totals 250 - 60.50.
+    ''' </summary>
+    <Fact>
+    Public Sub Editor_AddsADiscountItemWithTheToolSleva()
+        Dim ID = Faktura()
+        Core.[Shared].ErrorHandler.IsUiEnabled = True
+        Try
+            Using Frm As New IxleZa.Vydej.Doklad_Faktura(ID, False)
+                Frm.Show()
+                Application.DoEvents()
+                Dialogy(Sub() Nastroj(Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(Frm, "Synaptic_Vydej_Polozky1"), "Sleva"),
+                        Sub(Dlg)
+                            Find(Of Control)(Dlg, "TxtDuvodSlevy").Text = "Věrnostní sleva"
+                            Find(Of Ixleza.Controls.INumericEditor)(Dlg, "SlevaBezDPH").Value = 50
+                            Klik(Find(Of Control)(Dlg, "BtnOK"))
+                        End Sub)
+                Klik(Find(Of Control)(Frm, "BtnOK"))
+            End Using
+        Finally
+            Core.[Shared].ErrorHandler.IsUiEnabled = False
+        End Try
+        Assert.Empty(Shown)
+        Assert.Equal("-50|21", CStr(Value("SELECT concat(Cena_Celkem_PoSleve, '|', DPHSazba) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND ID_Typ=15", ID)))
+        Assert.Equal(189.5, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
+    End Sub
+
+    ''' <summary>
+    ''' The item list's tool PrintLabelsByOne on an invoice item, where the form is chosen before
+    ''' printing (SET_ID 100018010), opens the label print window (032 TiskStitek) on the stock-label
+    ''' form, in the program's own culture (no default label set); its OK queues one label of the item.
+    ''' </summary>
+    <Fact>
+    Public Sub Editor_PrintLabelsByOneOpensThePrintWindow()
+        Dim ID = Faktura()
+        Value("INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (100018010, N'1')")
+        Dim Okno As String = Nothing
+        Core.[Shared].ErrorHandler.IsUiEnabled = True
+        Try
+            Using Frm As New IxleZa.Vydej.Doklad_Faktura(ID, False)
+                Frm.Show()
+                Application.DoEvents()
+                Dim Polozky = Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(Frm, "Synaptic_Vydej_Polozky1")
+                Find(Of Core.IxleZaGrid)(Polozky, "Grd").Rows(0).Selected = True
+                MonoCulture(Sub() Dialogy(Sub() Nastroj(Polozky, "PrintLabelsByOne"),
+                                          Sub(Dlg)
+                                              Okno = Dlg.GetType.Name & ": " & Find(Of Control)(Dlg, "CboDokument").Text
+                                              Klik(Find(Of Control)(Dlg, "BtnOk"))
+                                          End Sub))
+            End Using
+        Finally
+            Core.[Shared].ErrorHandler.IsUiEnabled = False
+            Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100018010")
+        End Try
+        Dim Stitek = "SELECT ID FROM PRINT_Report WHERE ID_Skupina=18"
+        Dim Polozka = CInt(Value("SELECT min(ID) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID))
+        Dim Fronta = Value("SELECT string_agg(concat(ReportQry, 'x', ReportCopies), ' ') FROM OBROLIN_PrintSpooler WHERE ID_Report IN (" & Stitek & ")") & ""
+        Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report IN (" & Stitek & ")")
+        Assert.Equal("TiskStitek: Skladový štítek", Okno)
+        Assert.Empty(Shown)
+        Assert.Equal(Polozka & "x1", Fronta)
+    End Sub
+
     ''' <summary>The editor keeps an invoice without items open on OK (ValidateForm): a message, nothing saved.</summary>
     <Fact>
     Public Sub Editor_RefusesToSaveAnInvoiceWithoutItems()

@@ -9,7 +9,8 @@ Imports IxleZa.Prijem
 ''' to Core: a received invoice made in frmAddDoklad on the dates it sets, an item typed in its
 ''' dialog (the editor's amounts then show its base and VAT), saved in its editor,
 ''' reopened and found in PRIJATE_DOKL_SEZNAM (a DUZP after the issue date refused), a goods item
-''' added to it and its acceptance protocol opened; a supplier's delivery note edited and deleted from
+''' added to it, its acceptance protocol opened and the item's product card opened from it; the list's
+''' comparison with orders (CompareOrders); a supplier's delivery note edited and deleted from
 ''' PRIJ_DOD_LIST.
 ''' </summary>
 <Collection("Start")>
@@ -114,24 +115,31 @@ Public Class PrijemPrijateDokladyTests
                     Taby.SelectedTab = Taby.Tabs("Items")
                     Application.DoEvents()
                     Find(Of UltraGrid)(Find(Of AX_Prijem_Polozky)(Editor, "AX_Prijem_Polozky1"), "Grd").ContextMenuStrip.Items("mnPridat_1").PerformClick()
-                    ' Every window the protocol's tab shows (an error box) is noted and closed.
+                    ' Every window that the protocol's tab shows, and its tools Doklad (the protocol's lines
+                    ' from the items) and KartaProduktu, is noted and closed: the product card alone, opened
+                    ' in the program's own culture.
                     Core.[Shared].ErrorHandler.IsUiEnabled = True
                     Try
                         Using Hlidac As New Timer With {.Interval = 100}
                             AddHandler Hlidac.Tick, Sub()
-                                                        For Each Okno In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso x IsNot Editor).ToList()
-                                                            Okna.Add(String.Join(" ", Okno.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(Okno)))))
-                                                            Okno.DialogResult = DialogResult.OK
+                                                        For Each Okno In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso x IsNot Editor AndAlso Not TypeOf x Is frmAddDoklad).ToList()
+                                                            Okna.Add(Okno.GetType().Name & ": " & String.Join(" ", Okno.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(Okno)))))
+                                                            Okno.DialogResult = DialogResult.Cancel
                                                         Next
                                                     End Sub
                             Hlidac.Start()
                             Taby.SelectedTab = Taby.Tabs("ItemCheck")
                             Application.DoEvents()
+                            Dim Prejimka = Find(Of Prijem_Prejimka)(Editor, "Prijem_Prejimka1")
+                            Nastroj(Prejimka, "Doklad")
+                            Protokol = Find(Of UltraGrid)(Prejimka, "Grd")
+                            Cekej(Function() Protokol.Rows.Count = 1)
+                            Protokol.Rows(0).Selected = True
+                            MonoCulture(Sub() Nastroj(Prejimka, "KartaProduktu"))
                         End Using
                     Finally
                         Core.[Shared].ErrorHandler.IsUiEnabled = False
                     End Try
-                    Protokol = Find(Of UltraGrid)(Find(Of Prijem_Prejimka)(Editor, "Prijem_Prejimka1"), "Grd")
                     Klik(Find(Of Control)(Editor, "BtnOK"))
                 End Sub,
                 Sub(Polozka)
@@ -145,10 +153,39 @@ Public Class PrijemPrijateDokladyTests
                     Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Polozka, "cboMJednotky").SelectedIndex = 0
                     Klik(Find(Of Control)(Polozka, "BtnOK"))
                 End Sub)
-        Assert.Empty(Okna)
+        Assert.Equal("Karta_Produktu", Assert.Single(Okna).Split(":"c)(0))
         Assert.NotNull(Protokol.DataSource)
         Assert.Equal(5.0, CDbl(Value("SELECT Mnozstvi_Prijem FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID)))
         Assert.Equal(450.0, CDbl(Value("SELECT Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID)))
+    End Sub
+
+    ''' <summary>
+    ''' The list's tool CompareOrders on a received invoice (frmVyhodnoceniDodavek, for a user who sees
+    ''' only the session's centre) lists the supplier's documents, the invoice ticked.
+    ''' </summary>
+    <Fact>
+    Public Sub PRIJATE_DOKL_SEZNAM_CompareOrdersListsTheSuppliersDocuments()
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, IDDodavatel, IDDodavatel, 1, "FP-009-CMP", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(85) Then Return
+        Using F As New FrmPrijateDoklady
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Seznam_Doklady)(F, "Seznam_Doklady1")
+            Radek(Find(Of UltraGrid)(Seznam, "Grd"), ID)
+            Dim Doklady As List(Of String) = Nothing
+            Using Hlidac As New Timer With {.Interval = 100}
+                AddHandler Hlidac.Tick, Sub()
+                                            Dim Okno = Application.OpenForms.OfType(Of frmVyhodnoceniDodavek).FirstOrDefault
+                                            If Okno Is Nothing OrElse Doklady IsNot Nothing Then Return
+                                            Doklady = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(Okno, "lstDoklady").Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).Select(Function(i) CStr(i.Value) & " " & i.CheckState.ToString).ToList
+                                            Okno.Close()
+                                        End Sub
+                Hlidac.Start()
+                Nastroj(Seznam, "CompareOrders")
+                Cekej(Function() Doklady IsNot Nothing)
+            End Using
+            Assert.Equal({"FP-009-CMP Checked"}, Doklady)
+        End Using
     End Sub
 
     <Fact>

@@ -88,4 +88,15 @@ Public Module TestHelpers
         Globalization.CultureInfo.DefaultThreadCurrentCulture = C
         Threading.Thread.CurrentThread.CurrentCulture = C
     End Sub
+
+    ''' <summary>Runs Action in Mono's own cs-CZ number data (an empty NaN symbol), as the program runs.</summary>
+    Public Sub MonoCulture(Action As Action)
+        Dim Cisla = Globalization.CultureInfo.CurrentCulture.NumberFormat
+        Cisla.NaNSymbol = ""
+        Try
+            Action()
+        Finally
+            Cisla.NaNSymbol = "NaN"
+        End Try
+    End Sub
 End Module

@@ -48,6 +48,7 @@ Public Class VydejkaEditorTests
             Value("DELETE FROM SKLAD_Produkty WHERE ID=(SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@ID)", K)
             Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", K)
         Next
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'T052F-S'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
         Value("DELETE FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@ID", Doprava)
         Core.NETCore.Partneri.Partner.SetNew(PredtimPartneri)
@@ -140,6 +141,11 @@ Public Class VydejkaEditorTests
             Find(Of Control)(f, "txtVyhrady").Text = "Chybí jeden kus"
             Find(Of Control)(f, "txtReseni").Text = "Doposláno"
             Kliknout(Find(Of Control)(f, "btnOK"))
+        ElseIf f.Controls.OfType(Of ListBox).Any Then
+            ' Core Produkty.UI.List_Produkty: its lines noted, the item's own product (preselected) kept.
+            Dim Seznam = f.Controls.OfType(Of ListBox).Single
+            Zpravy.Add(String.Join(", ", Seznam.Items.Cast(Of Object).Select(Function(i) Seznam.GetItemText(i))))
+            f.DialogResult = DialogResult.OK
         ElseIf f.GetType.Name.Contains("MessageBox") Then
             Zpravy.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)) & String.Join("/", Environment.StackTrace.Split(CChar(vbLf)).Where(Function(l) l.Contains("IxleZa.Vydej") OrElse l.Contains("Core.")).Take(4)))
             f.DialogResult = DialogResult.Yes
@@ -245,6 +251,29 @@ Public Class VydejkaEditorTests
         Ridit(Sub() R = Core.NETCore.Warehouse.Vydejka.GetNew.Add())
         Assert.Equal(-1, R)
         Assert.Equal(Pocet, CInt(Value("SELECT count(*) FROM DOKLADY_Prijemky")))
+    End Sub
+
+    ''' <summary>
+    ''' The item list's tool service_ZmenitDodavatele on a goods item of a note (2 pieces issued from a
+    ''' card of 10) lists the products of the item's group with their stock in the session's warehouse.
+    ''' </summary>
+    <Fact>
+    Public Sub Editor_ZmenitDodavateleListsTheGroupsProductsWithTheirStock()
+        Dim P1 = Produkt("T052F-6", 10), P2 = Produkt("T052F-7", 4)
+        Dim Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'T052F-S') SELECT SCOPE_IDENTITY()"))
+        Value("UPDATE SKLAD_Produkty SET ID_Parent=@ID WHERE ID IN (" & P1 & ", " & P2 & ")", Skupina)
+        Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Dim ID = Core.NETCore.Warehouse.Vydejka.Create(Session, Partner, Partner, Core.NETCore.Warehouse.Enums.DruhVydeje.VydejkaMaterial, 1, False, -1)
+        Assert.True(Core.NETCore.Warehouse.Vydejka.CreateItem(Session, ID, P1, Karty(0), 1, 2, "", 40, 60, 60, 1, 0, False, -1, True) > 0)
+        Editor = Sub(f)
+                     Dim Grd = Polozky(f).Grd
+                     Cekej(Function() Grd.Rows.Count = 1)
+                     Grd.Rows(0).Selected = True
+                     ClickTool(Polozky(f), "service_ZmenitDodavatele")
+                     Find(Of Button)(f, "BtnStorno").PerformClick()
+                 End Sub
+        Ridit(Sub() Core.NETCore.Warehouse.Vydejka.GetNew.Open(ID))
+        Assert.Equal("T052F-6  (8), T052F-7  (4)", Zpravy.First)
     End Sub
 
     ''' <summary>A delivery note of the partner with one goods item not yet written to stock.</summary>

@@ -182,7 +182,7 @@ Public Class frmVyhodnoceniDodavek
                                         "           AND Datum>Dateadd(Day,@Dni,GetDate()) " & _
                                         "           AND DOKLADY.ID_Kontakt=@IDDodavatel " & _
                                         IIf(Not Users.User.ZobrazitVsechnaStrediska, " AND DOKLADY.ID_Stredisko=@IDStredisko", "") & _
-                                        "ORDER BY   Datum Desc   " & _
+                                        " ORDER BY   Datum Desc   " & _
                                         " ", Database.Connection)
             cmd.Parameters.AddWithValue("@IDDodavatel", iIDDodavatel)
             cmd.Parameters.AddWithValue("@Dni", tbStari_Doklady.Value * -1)

@@ -247,7 +247,7 @@ Partial Class Add_Polozka_Sleva
         'BtnOK
         '
         Me.BtnOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.BtnOK.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.BtnOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.BtnOK.ImageSize = New System.Drawing.Size(12, 12)
         Me.BtnOK.Location = New System.Drawing.Point(405, 10)
         Me.BtnOK.Name = "BtnOK"

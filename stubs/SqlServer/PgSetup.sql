@@ -122,7 +122,10 @@ CREATE FUNCTION dbo.charindex(text, text, integer) RETURNS integer LANGUAGE sql 
   'SELECT CASE WHEN strpos(substr($2, greatest($3, 1)), $1) = 0 THEN 0 ELSE strpos(substr($2, greatest($3, 1)), $1) + greatest($3, 1) - 1 END';
 CREATE FUNCTION dbo.replicate(text, integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT repeat($1, $2)';
 CREATE FUNCTION dbo.space(integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT repeat('' '', $1)';
-CREATE FUNCTION dbo.str(numeric) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT lpad(round($1)::text, 10)';
+-- str(float [, length [, decimals]]): rounded, right-aligned in length, decimals cut to fit; ** when it cannot
+CREATE FUNCTION dbo.str(double precision, integer DEFAULT 10, integer DEFAULT 0) RETURNS text LANGUAGE sql IMMUTABLE AS $$
+  SELECT CASE WHEN length(round($1::numeric)::text) > $2 THEN repeat('*', $2)
+    ELSE lpad(round($1::numeric, greatest(least($3, 16, $2 - length(round($1::numeric)::text) - 1), 0))::text, $2) END $$;
 CREATE FUNCTION dbo.isnumeric(text) RETURNS integer LANGUAGE sql IMMUTABLE AS
   $$SELECT CASE WHEN $1 ~ '^\s*[-+]?([0-9]+[.,]?[0-9]*|[.,][0-9]+)([eE][-+]?[0-9]+)?\s*$' THEN 1 ELSE 0 END$$;
 CREATE FUNCTION dbo.isnumeric(numeric) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT 1';

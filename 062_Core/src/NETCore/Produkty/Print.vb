@@ -38,7 +38,8 @@ Public Class Print
 
     Public Shared Function GetDefaultNastaveniSkladovyStitek() As NastaveniSkladovyStitek
         Dim v = Database.Scalar("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@ID", "@ID", 100018014) & ""
-        Return New NastaveniSkladovyStitek With {.IDLabel = If(IsNumeric(v), CInt(v), -1)}
+        Dim IDLabel As Integer
+        Return New NastaveniSkladovyStitek With {.IDLabel = If(Integer.TryParse(v, IDLabel), IDLabel, -1)}
     End Function
 
 End Class

@@ -3,10 +3,11 @@ Namespace Printing.Enums
 Public Enum PocetKopiiProTisk
     Jedna = 1
     PodleKusu = 2
-    PocetStejnejchProduktu = 2
     Rucne = 3
     Definovano_v_sestave = 4
-    StejneProdukty = 5
+    ''' <summary>Stitky polozek dokladu (052): po jednom, nebo kopie podle mnozstvi ve sloupci polozky.</summary>
+    StejneProdukty = Jedna
+    PocetStejnejchProduktu = Definovano_v_sestave
     ''' <summary>Jedna kopie; kopie podle mnozstvi polozky (053 stitky objednavky).</summary>
     _1Kopie = Jedna
     _PodleStavuSkladu = PodleKusu
