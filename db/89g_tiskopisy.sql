@@ -144,6 +144,10 @@ FROM (VALUES
     (501, N'Návrh mezd', 'MZDY_Navrhy')
 ) AS T (Skupina, Nazev, Tabulka)
 GO
+-- The default stock label of the items' label tools and the product card (Core Produkty.Print.
+-- GetDefaultNastaveniSkladovyStitek, SET_ID 100018014): the stock-label form above.
+INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) SELECT 100018014, CAST(ID AS nvarchar(20)) FROM PRINT_Report WHERE ID_Skupina=18
+GO
 
 -- Forms whose selection also names further tables: each joins by its Link, the printing user
 -- (v_UZIVATELE_Jmeno of the internal document) by none.

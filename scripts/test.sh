@@ -64,7 +64,7 @@ run_tests() {
   # What the database stand-in reported (its last lines), after a failed run.
   [ $rc -eq 0 ] || tail -n 30 "$IXLEZA_PG_DATA/sqlserver.log" 2>/dev/null || true
 }
-run_tests
+run_tests "$@"
 # A run that the runner's crash cut short runs again, whole, on a database loaded afresh (twice at most).
 for retry in 1 2; do
   [ -z "$failed_tests" ] && [ $rc -ne 0 ] && ! grep -q "Finished: " "$last_log" || break
