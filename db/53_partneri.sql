@@ -50,7 +50,8 @@ ALTER TABLE SYSTEM_Kontakty ADD
     EDIDontUseMinicross int NULL,
     EDIPercentCharge float NULL,
     EDISendCustomInfo int NULL,
-    EDISupplierWSType int NULL,
+    -- -1: no service type chosen yet, for which the EDI settings (frmEDIConfig) select the first.
+    EDISupplierWSType int NOT NULL DEFAULT -1,
     EDIUseStrediskoLogin int NULL,
     EDIUseSupplierInternalCode int NULL,
     Eshop_EnableChildRegistration int NULL,
@@ -310,7 +311,8 @@ CREATE TABLE IMPORT_Sessions (
 GO
 
 -- Bonus points: points credited to a partner and points used (ID_Document -1: entered by hand),
--- and the bonus profiles with their brands.
+-- and the bonus profiles with their brands (frmAddBonusProfile: the value of a point on a sale and
+-- on a return, the margin and the brands a profile is limited to).
 CREATE TABLE SYSTEM_Kontakty_BonusPoints (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Partner int NULL,
@@ -337,7 +339,12 @@ CREATE TABLE SYSTEM_Kontakty_BonusPointsProfiles (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Name nvarchar(100) NULL,
     ValidFrom datetime NULL,
-    ValidTo datetime NULL
+    ValidTo datetime NULL,
+    HodnotaProdej float NULL,
+    HodnotaVraceni float NULL,
+    OmezitMarzi int NULL,
+    OmezitMarziProcenta float NULL,
+    OmezitVyrobce int NULL
 )
 GO
 
@@ -348,11 +355,13 @@ CREATE TABLE SYSTEM_Kontakty_BonusPointsProfiles_Brands (
 )
 GO
 
--- Price levels and price areas (regional price lists) that partners are assigned to.
+-- Price levels and price areas (regional price lists) that partners are assigned to; a level's
+-- discount and margin (the customer's prices, frmSlevy, start from them).
 CREATE TABLE GLOBAL_CenoveHladiny (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Nazev nvarchar(100) NULL,
     Rabat_Procenta float NULL,
+    Marze_Procenta float NULL,
     SlevaProcenta float NULL,
     Referencni int NULL
 )
@@ -511,6 +520,43 @@ ALTER TABLE SYSTEM_Kontakty ADD
     Vlastnik_Zamek_Datum datetime NULL
 GO
 
+-- The partner card's settings dialogs: transport per weekday (Frm_Obchodni_Odberatel: Doprava_1 to
+-- _7 Monday to Sunday, Ostatni every day; the day's check state, carrier group _Val and receiving
+-- branch _Kam), the supplier settings (FrmNastaveniDodavatele), the e-shop access (SetingEshop: its
+-- web service rights and supervisor flag are read straight as booleans, hence 0 by default; the VIP
+-- grant by whom and when), invoicing (frmSetFakturace: due period 1 standard, 2 individual; the
+-- credit rating, -1 none, the empty item its list selects), a subdealer's delivery address
+-- (frmSubDealer) and the names of the partner's CRM folders (Synaptic_Kontakty_Slozky).
+ALTER TABLE SYSTEM_Kontakty ADD
+    Doprava_1 int NULL, Doprava_2 int NULL, Doprava_3 int NULL, Doprava_4 int NULL,
+    Doprava_5 int NULL, Doprava_6 int NULL, Doprava_7 int NULL,
+    Doprava_1_Val int NULL, Doprava_2_Val int NULL, Doprava_3_Val int NULL, Doprava_4_Val int NULL,
+    Doprava_5_Val int NULL, Doprava_6_Val int NULL, Doprava_7_Val int NULL,
+    Doprava_Ostatni_Kam int NULL, Doprava_1_Kam int NULL, Doprava_2_Kam int NULL, Doprava_3_Kam int NULL,
+    Doprava_4_Kam int NULL, Doprava_5_Kam int NULL, Doprava_6_Kam int NULL, Doprava_7_Kam int NULL,
+    PrintKodDod int NULL,
+    CrossFromBarCode int NULL,
+    ExportovatCenik int NULL,
+    IDOtherIS int NULL,
+    EshopZak_2Heslo nvarchar(25) NULL,
+    EshopZak_emailSend int NULL,
+    EshopZak_email nvarchar(100) NULL,
+    EshopZak_OrderIfNot int NULL,
+    Web_OverenaRegistrace int NULL,
+    Eshop_Poznamka nvarchar(80) NULL,
+    WsExportInvoices int NOT NULL DEFAULT 0,
+    WsExportDeliveryNotes int NOT NULL DEFAULT 0,
+    WsImportOrders int NOT NULL DEFAULT 0,
+    Eshop_Supervisor int NOT NULL DEFAULT 0,
+    Eshop_VIP int NULL,
+    Eshop_VIP_IDPovolil int NULL,
+    Eshop_VIP_Datum datetime NULL,
+    Splatnost_Typ int NULL,
+    IDBonita int NOT NULL DEFAULT -1,
+    ID_MaterskaDodAdresa int NULL,
+    Folders_Names nvarchar(500) NULL
+GO
+
 ALTER TABLE SYSTEM_Kontakty_Vystrahy ADD Dulezitost int NULL
 GO
 
@@ -530,7 +576,8 @@ GO
 -- A partner's (or, under the negated ID, an order profile's) order settings as 038's
 -- CustomOrderConfiguration reads them: OrderCustom 0 standard, 1 own, 2 the profile
 -- OrderCustom_IDProfile; per order type whether it is allowed, the fallback warehouse, taking
--- backorders, delivering by itself and the fallback transport.
+-- backorders, delivering by itself and the fallback transport. IDSkladyPrior: a distributor's
+-- warehouses in the order the e-shop prefers them, IDs joined by commas (038 SettingForIxlezaWeb).
 CREATE TABLE SYSTEM_Kontakty_Settings (
     ID int IDENTITY(1,1) PRIMARY KEY,
     IDPartner int NULL,
@@ -560,7 +607,8 @@ CREATE TABLE SYSTEM_Kontakty_Settings (
     OrderCustom_StockProducent_IDTransport int NULL,
     OrderCustom_PersonalFast int NULL,
     OrderCustom_PersonalFast_IDAlternativeStock int NULL,
-    OrderCustom_PersonalFast_TakeBO int NULL
+    OrderCustom_PersonalFast_TakeBO int NULL,
+    IDSkladyPrior nvarchar(500) NULL
 )
 GO
 

@@ -124,7 +124,8 @@ INSERT INTO PRACOVNIVYKAZY_DruhPrace (ID, Nazev, Poradi, Nabizet, JePrace) VALUE
 SET IDENTITY_INSERT PRACOVNIVYKAZY_DruhPrace OFF
 GO
 
--- Work sheet days: one row per employee, employment and day (Rok, Mesic, Den).
+-- Work sheet days: one row per employee, employment and day (Rok, Mesic, Den); OpusteniAno, the
+-- day's leave of the workplace, is read straight as a boolean (frm_UkoloveListy_Edit).
 CREATE TABLE PRACOVNIVYKAZY_UkoloveListy (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Zamestnanec int NULL,
@@ -139,7 +140,7 @@ CREATE TABLE PRACOVNIVYKAZY_UkoloveListy (
     PracovniDobaDo datetime NULL,
     PrestavkaOd datetime NULL,
     PrestavkaDo datetime NULL,
-    OpusteniAno int NULL,
+    OpusteniAno int NOT NULL DEFAULT 0,
     OpusteniDuvod int NULL,
     OpusteniSpec nvarchar(255) NULL,
     OpusteniOd datetime NULL,

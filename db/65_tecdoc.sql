@@ -56,14 +56,55 @@ GO
 ALTER TABLE SYSTEM_Kontakty_Dodavatele_StavSkladu ADD ID_Skupina int NULL
 GO
 
--- The customer's basket (ID_Objednavka -1: not yet ordered).
+-- The customer's basket (ID_Objednavka -1: not yet ordered) of a session (038 Basket: the item
+-- found again by its GUID, its codes, prices per unit and in total, before and after the discount,
+-- without and with VAT, in the main and the foreign currency, and the search it came from).
 CREATE TABLE SHOP_Basket (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Objednavka int NULL,
     ID_Zakaznik int NULL,
     ID_Zakaznik_Provozovna int NULL,
     ID_Skupina int NULL,
-    MJ_Objednano float NULL
+    MJ_Objednano float NULL,
+    ID_Distributor int NULL,
+    GUID nvarchar(50) NULL,
+    SessionGUID nvarchar(50) NULL,
+    ID_Produkt int NULL,
+    ID_SkladKarta int NULL,
+    Kod_Skupiny nvarchar(100) NULL,
+    Kod_Produktu nvarchar(100) NULL,
+    Kod_Vyrobce nvarchar(100) NULL,
+    Kod_Dodavatele nvarchar(100) NULL,
+    Znacka nvarchar(50) NULL,
+    Popis nvarchar(255) NULL,
+    Cena_MJ float NULL,
+    Cena_MJ_sDPH float NULL,
+    Cena_MJ_PoSleve float NULL,
+    Cena_MJ_PoSleve_sDPH float NULL,
+    Cena_Celkem float NULL,
+    Cena_Celkem_sDPH float NULL,
+    Cena_Celkem_PoSleve float NULL,
+    Cena_Celkem_PoSleve_sDPH float NULL,
+    Sleva_Procenta float NULL,
+    Sleva_Castka float NULL,
+    Cena_Priplatky float NULL,
+    Cena_Priplatky_sDPH float NULL,
+    Cena_MJ_Cizi float NULL,
+    Cena_MJ_sDPH_Cizi float NULL,
+    Cena_MJ_PoSleve_Cizi float NULL,
+    Cena_MJ_PoSleve_sDPH_Cizi float NULL,
+    Cena_Celkem_Cizi float NULL,
+    Cena_Celkem_sDPH_Cizi float NULL,
+    Cena_Celkem_PoSleve_Cizi float NULL,
+    Cena_Celkem_PoSleve_sDPH_Cizi float NULL,
+    Sleva_Castka_Cizi float NULL,
+    Cena_Priplatky_Cizi float NULL,
+    Cena_Priplatky_sDPH_Cizi float NULL,
+    ID_Mena int NULL,
+    ID_Mena_Cizi int NULL,
+    Poznamka nvarchar(50) NULL,
+    DPHSazba float NULL,
+    HistoryInfo nvarchar(300) NULL
 )
 GO
 

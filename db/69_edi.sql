@@ -78,12 +78,14 @@ CREATE TABLE UCTO_Predkontace_Polozky (
 )
 GO
 
--- Settings of the Pohoda, Money and Symfonia exports (SET_ID keyed) and of the MKSoft export per centre.
+-- Settings of the Pohoda, Money and Symfonia exports (SET_ID keyed; rows 283, 285 and 286 hold an XSLT
+-- template) and of the MKSoft export per centre (its configuration as XML in row 999).
 CREATE TABLE EDI_SETTINGS_Pohoda (
     ID int IDENTITY(1,1) PRIMARY KEY,
     SET_ID int NULL,
     SET_VALUE nvarchar(500) NULL,
-    Poznamka nvarchar(500) NULL
+    Poznamka nvarchar(500) NULL,
+    Xslt_Template nvarchar(max) NULL
 )
 GO
 
@@ -91,7 +93,8 @@ CREATE TABLE EDI_SETTINGS_MKSOFT (
     ID int IDENTITY(1,1) PRIMARY KEY,
     SET_ID int NULL,
     SET_VALUE nvarchar(500) NULL,
-    IDStredisko int NULL
+    IDStredisko int NULL,
+    XML_Configuration nvarchar(max) NULL
 )
 GO
 -- The MKSoft export's accounts of a received document per supplier (setMKSOFT_PDL, EditPredkontace).

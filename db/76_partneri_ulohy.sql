@@ -1,14 +1,28 @@
 -- 046 Partneri: partners' licences (frmLicenceManager: GLOBAL_Tasks of task type 110 with their
--- licence lines), CRM meetings (Karta_CRM: position and who edited), a contact's main flag
--- (Add_Kontakt), the partner card's lists of contact persons and warnings, a customer's bonus
--- profile (frmBonusPointsFullList).
+-- licence lines; frmLicence: the currency and what is printed and e-mailed with each invoicing),
+-- CRM meetings (Karta_CRM: position and who edited), a contact's main flag (Add_Kontakt), the
+-- partner card's lists of contact persons and warnings, a customer's bonus profile
+-- (frmBonusPointsFullList).
 
 ALTER TABLE GLOBAL_Tasks ADD
     ID_Ukol int NULL,
     ID_Typ int NULL,
     IDTaskType int NULL,
     LIC_IDPartner int NULL,
-    LIC_IDMena int NULL
+    LIC_IDMena int NULL,
+    LIC_AutoPrint int NULL,
+    LIC_AutoPrintStation nvarchar(100) NULL,
+    LIC_AutoPrintIDReport1 int NULL,
+    LIC_AutoPrintCopies1 int NULL,
+    LIC_AutoPrintIDReport2 int NULL,
+    LIC_AutoPrintCopies2 int NULL,
+    LIC_AutoSendEmail int NULL,
+    LIC_AutoSendEmailIDReport int NULL,
+    LIC_AutoSendEmailAddr nvarchar(250) NULL,
+    LIC_AutoSendEmailSubject nvarchar(80) NULL,
+    LIC_AutoSendEmailBody nvarchar(250) NULL,
+    LIC_AddPeriodInfo int NULL,
+    LIC_AddPeriodInfoType int NULL
 GO
 
 -- A licence line (frmLicenceItem) with its price as the line's price panel (ctlLicencePrice) saves

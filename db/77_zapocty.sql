@@ -41,7 +41,8 @@ ALTER TABLE DOKLADY ADD
 GO
 
 -- A document of an offset: which side (ID_Typ 1 liability, 2 receivable), the amount set off in
--- the main and in the offset's currency and the rate.
+-- the main and in the offset's currency and the rate; Castka_Puvodni, the document's signed amount
+-- when the offset proposal (FrmNavrhar) added it.
 ALTER TABLE DOKLADY_Zapocty ADD
     ID_Typ int NULL,
     ID_Zapocet int NULL,
@@ -49,6 +50,7 @@ ALTER TABLE DOKLADY_Zapocty ADD
     ID_Mena_Cizi int NULL,
     Castka_Pouzita decimal(18,2) NULL,
     Castka_Pouzita_Cizi decimal(18,3) NULL,
+    Castka_Puvodni decimal(18,2) NULL,
     Kurz decimal(18,4) NULL,
     Poznamka nvarchar(500) NULL
 GO

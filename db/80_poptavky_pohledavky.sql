@@ -61,7 +61,8 @@ GO
 -- at it through DOKLADY.ID_Pohledavka), the steps taken or planned on a package
 -- (DOKLADY_Pohledavky_Reseni; ID_Uzivatel -1 a step the automat planned), the kinds of step with
 -- their row colour (ARGB) and of agreement, and the automat's sequence of steps (TypCekani 1
--- waits DobaCekani days from the package's creation, 2 from the step before).
+-- waits DobaCekani days from the package's creation, 2 from the step before). A package's archiving
+-- (Dialog.archivace) keeps by whom and when; a step may be an agreement (Je_Dohoda, AddReseni).
 CREATE TABLE DOKLADY_Pohledavky_Baliky (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Cislo nvarchar(50) NULL,
@@ -76,6 +77,8 @@ CREATE TABLE DOKLADY_Pohledavky_Baliky (
     ID_PosledniAkce_Provedena int NULL,
     ID_PosledniReseni int NULL,
     Archivace int NULL,
+    Archivace_IDUzivatel int NULL,
+    Archivace_Datum datetime NULL,
     PocetDokladu int NULL,
     PocetJednani int NULL,
     Castka_Celkova float NULL,
@@ -104,6 +107,7 @@ CREATE TABLE DOKLADY_Pohledavky_Reseni (
     ID_Reseni int NULL,
     ID_Dohoda int NULL,
     ID_Uzivatel int NULL,
+    Je_Dohoda int NULL,
     Je_Splneno int NULL,
     Datum datetime NULL,
     Dohoda_Termin datetime NULL,

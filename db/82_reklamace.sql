@@ -3,7 +3,8 @@
 -- of returned items for suppliers, and what claims and returns read and write on documents, stock
 -- documents, centres, products and partners.
 
--- A claim (Add_Reklamace, Synaptic_Reklamace_Seznam; Database.NewID adds the row).
+-- A claim (Add_Reklamace, Synaptic_Reklamace_Seznam; Database.NewID adds the row); ID_Zasilka: the
+-- shipment to the supplier it went with (002 SupplierShipmentManager).
 CREATE TABLE REKLAMACE (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Kontakt int NULL,
@@ -46,6 +47,7 @@ CREATE TABLE REKLAMACE (
     RS_ID_Doprava int NULL,
     RS_Oprava_ID_Opravil int NULL,
     RS_Oprava_ID_PrijatyDoklad int NULL,
+    ID_Zasilka int NULL,
     Mnozstvi float NULL,
     Kulance_Spoluucast float NULL,
     DT_Prijeti datetime NULL,

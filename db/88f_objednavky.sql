@@ -3,7 +3,9 @@
 -- order proposals (OBJEDNAVKY_Navrhy) with their rows, and what the wizard and lists read beside them.
 
 -- Orders (48_logistics.sql made the table): number, currencies and rate, sending and settling,
--- order group, amounts, the source centre and warehouse of an inter-branch order, EDI sending.
+-- order group, amounts, the source centre and warehouse of an inter-branch order, EDI sending; the
+-- contract, business case and payment method that the supplier order's editor (ObjednavkaDodavatel)
+-- writes empty (-1).
 ALTER TABLE OBJEDNAVKY ADD
     Cislo_Objednavky_Odberatele nvarchar(50) NULL,
     ID_Objednatel int NULL,
@@ -24,7 +26,10 @@ ALTER TABLE OBJEDNAVKY ADD
     EDISent int NULL,
     EDISentDate datetime NULL,
     EDISentUserID int NULL,
-    SupplierHoldBO int NULL
+    SupplierHoldBO int NULL,
+    Zakazka nvarchar(50) NULL,
+    ID_Pripad int NULL,
+    ID_FormaUhrady int NULL
 GO
 
 ALTER TABLE OBJEDNAVKY_Polozky ADD

@@ -93,11 +93,15 @@ ALTER TABLE OBJEDNAVKY_Polozky ADD
     CustomerInfo1 nvarchar(50) NULL
 GO
 
--- Amounts of order items prepared for transport.
+-- Amounts of order items prepared for transport, per release; the release commit stamps when and by
+-- whom.
 CREATE TABLE OBJEDNAVKY_Polozky_TransportPrepare (
     ID int IDENTITY(1,1) PRIMARY KEY,
     IDPolozkaObjednavky int NULL,
-    Mnozstvi float NULL
+    IDPolozkaRelease int NULL,
+    Mnozstvi float NULL,
+    DateCommited datetime NULL,
+    IDUserCommited int NULL
 )
 GO
 
@@ -121,7 +125,9 @@ ALTER TABLE SYSTEM_Kontakty ADD
 GO
 
 -- The realisation (FrmVydejObjednavek) lists the orders of the centres that a warehouse serves, and the
--- originally released quantity of each release.
+-- originally released quantity of each release; the release commit (ctlCommitReleaseBySupplier,
+-- ByCustomer) stamps who committed a release and reads the batch (ReleaseGUID) it was made in, and the
+-- received order's items (Synaptic_Objednavky_Prijate_Polozky) its expedition state and who set it.
 CREATE TABLE PROVOZOVNY_CIS_Sklady_Strediska (
     ID int IDENTITY(1,1) PRIMARY KEY,
     IDSklad int NULL,
@@ -131,7 +137,11 @@ GO
 
 ALTER TABLE OBJEDNAVKY_Polozky_Release ADD
     ORIGQTY float NULL,
-    IDObjednavka int NULL
+    IDObjednavka int NULL,
+    ReleaseGUID nvarchar(50) NULL,
+    IDUserCommit int NULL,
+    ExpeditionStatus int NULL,
+    IDUserExpeditionStatusChange int NULL
 GO
 
 -- What the realisation reads of an order (its own final document and its type) and of its items

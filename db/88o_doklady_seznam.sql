@@ -29,12 +29,14 @@ GO
 ALTER TABLE DOKLADY_Polozky ADD ID_Objednavka int NULL
 GO
 
--- The invoice editor reads and sets the accounting rate and the supplier-document and note fields;
+-- The invoice editor reads and sets the accounting rate (Kurz_Ucto2; its inverse Kurz_Ucto, which
+-- the rate change frmZmenaKurzu writes beside it) and the supplier-document and note fields;
 -- the credit note's editor (Doklad_Dobropis) its note for the print and how it was sent (code list 10).
 ALTER TABLE DOKLADY ADD
     Poznamka_pro_tisk nvarchar(200) NULL,
     ID_ZpusobOdeslani int NULL,
     Kurz_Ucto2 float NULL,
+    Kurz_Ucto float NULL,
     DokladDod_1_Typ nvarchar(30) NULL,
     DokladDod_2_Typ nvarchar(30) NULL,
     DokladDod_3_Typ nvarchar(30) NULL,

@@ -1,7 +1,8 @@
 -- 052 Vydej: the delivery-note list VYDEJKY (ctlVydejky) and the manual invoicing of delivery
 -- notes (FrmFakturace): document group for mass print, cancellation document, customer
 -- confirmation, loans; the customer's billing preference and credit blocks; an invoice's date of
--- supply; the delivery-note items view.
+-- supply; the delivery-note items view; the recipient's address and contacts that 038's
+-- Vydejka.ImportInfoPrijemce_zObjednavky copies from the order.
 ALTER TABLE DOKLADY_Prijemky ADD
     DocGroup int NULL,
     StornoDocument int NULL,
@@ -9,7 +10,15 @@ ALTER TABLE DOKLADY_Prijemky ADD
     Zapujcka int NULL,
     ZapujckaDatum datetime NULL,
     Adresa_PRJ_Ulice nvarchar(255) NULL,
-    Adresa_PRJ_Mesto nvarchar(255) NULL
+    Adresa_PRJ_Mesto nvarchar(255) NULL,
+    Adresa_PRJ_Okres nvarchar(50) NULL,
+    Adresa_PRJ_Kraj nvarchar(30) NULL,
+    Adresa_PRJ_ICO nvarchar(20) NULL,
+    Adresa_PRJ_DIC nvarchar(20) NULL,
+    PRJ_Fax nvarchar(30) NULL,
+    PRJ_Mobil nvarchar(30) NULL,
+    PRJ_Email nvarchar(60) NULL,
+    PRJ_Www nvarchar(50) NULL
 GO
 
 -- The list counts the customer's orders marked for dispatch.
@@ -17,10 +26,13 @@ ALTER TABLE OBJEDNAVKY ADD
     Expedovat int NULL
 GO
 
+-- How a customer is invoiced: on invoices or on delivery notes, the kind of document and the period
+-- (Core Periody: 2 week to 6 year; monthly unless set, as the invoicing settings, frmSetFakturace,
+-- offer only these).
 ALTER TABLE SYSTEM_Kontakty ADD
     ID_TypFakturace int NULL,
     ID_TypFakturace_DruhDokladu int NULL,
-    ID_TypFakturace_TypObdobi int NULL,
+    ID_TypFakturace_TypObdobi int NOT NULL DEFAULT 3,
     Fakturace_Den int NULL,
     BlokovatDodaciListy int NULL,
     BlokovatPrevod int NULL,

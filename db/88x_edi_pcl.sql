@@ -27,8 +27,9 @@ CREATE TABLE DOKLADY_VAZBY_DodaciListy (
 GO
 
 -- The suppliers whose documents the EDI receipt (ImportEDI) fetches on-line: those that use the
--- Web2 exchange (046 frmEDIConfig) with a service of type 1.
-ALTER TABLE SYSTEM_Kontakty ADD UseWEB2_EDI int NULL
+-- Web2 exchange (046 frmEDIConfig, which reads the flag straight as a boolean) with a service of
+-- type 1.
+ALTER TABLE SYSTEM_Kontakty ADD UseWEB2_EDI int NOT NULL DEFAULT 0
 GO
 ALTER TABLE SYSTEM_Kontakty_Settings ADD EDIWSType int NULL
 GO

@@ -23,6 +23,8 @@ ALTER TABLE SKLAD_Produkty ADD
     TecDoc_Locked int NULL,
     UCT_Predkontace int NULL,
     UCT_Predkontace_Ucet nvarchar(50) NULL,
+    -- A service's name on prints (Karta_Sluzba).
+    Nazev_Tisk nvarchar(80) NULL,
     -- The group has replacements (ctlReplacing), its suppliers' own priority (ctlSublistProdukty)
     -- and its manager (the card is locked for others) and a copy's original group (ctlCopies).
     Nahrady_Stav int NULL,
@@ -78,7 +80,8 @@ CREATE TABLE SKLAD_Produkty_VazbyTecDoc (
     Sortiment nvarchar(500) NULL
 )
 GO
--- The e-shop categories (ctlEshopStructure, SetEshopStructure) and the groups in them.
+-- The e-shop categories (ctlEshopStructure, SetEshopStructure) and the groups in them; a category
+-- shows all its goods unless OnStockOnly (read as a boolean) is set.
 CREATE TABLE SKLAD_Produkty_EshopStructure (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Level int NULL,
@@ -93,7 +96,7 @@ CREATE TABLE SKLAD_Produkty_EshopStructure (
     IsTop int NULL,
     SortIndex int NULL,
     ShowBB int NULL,
-    OnStockOnly int NULL
+    OnStockOnly int NULL DEFAULT 0
 )
 GO
 CREATE TABLE SKLAD_Produkty_EshopStructure_Connection (

@@ -5,6 +5,11 @@
 ALTER TABLE DOKLADY ADD Je_MimoIS int NULL, ID_TypZalohy int NULL
 GO
 
+-- The goods check's lock (FrmZamekPrejimka): locked (1), by whom and when; only that user may
+-- change the check's quantities (Prijem_Prejimka).
+ALTER TABLE DOKLADY ADD PPPodepsano int NULL, PPPodepsano_IDUzivatel int NULL, PPPodepsano_Datum datetime NULL
+GO
+
 -- A received document's transport details (Doklad_Preprava): the carrier, the group and transport
 -- packaging (count, kind of code lists 139/140, material of 142, weight), planned and, with _2, as
 -- delivered, and the gross and net weight and volume.

@@ -1,12 +1,15 @@
 -- 009's goods item editor of a received document (Polozka_Zbozi): the supplier's brand and prefix
--- of the item, its costs in both currencies, its currency and the product group it reserves.
+-- of the item, its costs in both currencies, its currency and the product group it reserves; its
+-- stock unit price, which the rate change (Tools_ZmenaKurzu) and the cost spreading
+-- (frmRozpusteniNakladu) recompute beside the purchase price.
 ALTER TABLE DOKLADY_Polozky ADD
     Cena_Naklady float NULL,
     Cena_Naklady_Cizi float NULL,
     Cizi_Znacka nvarchar(50) NULL,
     Cizi_Prefix nvarchar(50) NULL,
     ID_Mena int NULL,
-    ID_Skupina int NULL
+    ID_Skupina int NULL,
+    Cena_MJ_Skladova float NULL
 GO
 
 -- Serial numbers of goods: received by an item of a received document (009 Add_SerNum,

@@ -59,6 +59,22 @@ CREATE TABLE SYSTEM_Kontakty_Ceniky_Polozky (
 )
 GO
 
+-- A customer's individual prices and quantity discounts (88zd_objednavky_editor.sql made the
+-- tables): ID_Typ 0 a fixed price (Cena), 1 a discount (Sleva), and who entered the row and when
+-- (Add_IndivCena, IndivCenyImport, Core ZvlastniCenik.Save; Add_MnozstevSleva).
+ALTER TABLE SYSTEM_Kontakty_Indivceny ADD
+    Sleva float NULL,
+    ID_Typ int NULL,
+    ID_Uzivatel int NULL,
+    Datum datetime NULL
+GO
+ALTER TABLE SYSTEM_Kontakty_Indivceny_Ms ADD
+    Cena float NULL,
+    ID_Typ int NULL,
+    ID_Uzivatel int NULL,
+    Datum datetime NULL
+GO
+
 -- A supplier's warehouses merged into one of its branches (frmSlucovaniSkladu; 038
 -- SettingForIxlezaWeb), and which warehouses the e-shop shows (EshopView, also frmSyncConfig).
 CREATE TABLE SYSTEM_Kontakty_Dodavatele_SpojeneSklady (

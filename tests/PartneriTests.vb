@@ -7,8 +7,9 @@ Imports Ixleza.Partneri
 ''' <summary>
 ''' 046 Partneri's jobs through its own screens on the SQL Server stand-in: the partner list
 ''' (KONTAKTY_SEZNAM_ALL) with the card it opens for a new partner, an edit and delete; the partner
-''' card's contacts, addresses and bank accounts and its order settings (Objednávky, with the order
-''' profiles); the licences (KONTAKTY_LICENCE), bonus points
+''' card's contacts, addresses and bank accounts, its order settings (Objednávky, with the order
+''' profiles) and its settings windows (transport, supplier, e-shop, invoicing, EDI, prices and
+''' individual prices); the licences (KONTAKTY_LICENCE), bonus points
 ''' (PREHLED_BONUSY), CRM meetings (KONTAKTY_CRM), supplier priority (SKLAD_PRIORITA_DODAV) and the
 ''' contact import (tool ImportKontakty).
 ''' </summary>
@@ -38,10 +39,11 @@ Public Class PartneriTests
         Value("DELETE FROM SYSTEM_Kontakty_Settings WHERE IDPartner" & Profily & "; DELETE FROM SYSTEM_Kontakty_SettingsOrder WHERE IDPartner" & Profily)
         Value("DELETE FROM SYSTEM_Kontakty_Settings_Profiles WHERE ProfileName LIKE N'Test 046%'")
         For Each t In {"SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID", "SYSTEM_Kontakty_CislaUctu WHERE KontaktID", "SYSTEM_Kontakty_Settings WHERE IDPartner", "SYSTEM_Kontakty_SettingsOrder WHERE IDPartner", "GLOBAL_Tasks WHERE LIC_IDPartner",
-                       "SYSTEM_Kontakty_BonusPoints WHERE ID_Partner", "SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner", "SYSTEM_Kontakty_CRM_Session WHERE IDKontakt"}
+                       "SYSTEM_Kontakty_BonusPoints WHERE ID_Partner", "SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner", "SYSTEM_Kontakty_CRM_Session WHERE IDKontakt", "SYSTEM_Kontakty_Indivceny WHERE ID_Kontakt"}
             Value("DELETE FROM " & t & Ours)
         Next
         Value("DELETE FROM a_Ciselnik WHERE Val_1 LIKE N'Test 046%'")
+        Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi='T046C'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%' OR ID_Centraly IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%')")
         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Assembly Is GetType(frmPartneri).Assembly).ToList
             f.Dispose()
@@ -253,10 +255,15 @@ Public Class PartneriTests
     ''' shown; Krok acts on it and on the windows it opens. Returns the texts of the message boxes.
     ''' </summary>
     Private Shared Function Objednavky(Karta As Karta_Sidlo, Krok As Action(Of Form)) As List(Of String)
+        Return Okna(Sub() Klik(Find(Of Control)(Karta, "btnObjednavky")), Krok)
+    End Function
+
+    ''' <summary>Runs Otevrit with error boxes shown; Krok acts on the other modal windows. Returns the texts of the message boxes.</summary>
+    Private Shared Function Okna(Otevrit As Action, Krok As Action(Of Form)) As List(Of String)
         Dim Zpravy As New List(Of String)
         Core.[Shared].ErrorHandler.IsUiEnabled = True
         Try
-            Dialogs(Sub() Klik(Find(Of Control)(Karta, "btnObjednavky")),
+            Dialogs(Otevrit,
                     Sub(d)
                         If d.GetType.Name = "MessageBoxForm" Then
                             Zpravy.Add(CStr(d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)))
@@ -270,6 +277,143 @@ Public Class PartneriTests
         End Try
         Return Zpravy
     End Function
+
+    ''' <summary>
+    ''' Opens a window of type T of the card by Otevrit (a tool or a button) twice, with error boxes
+    ''' shown: Nastavit sets values and the button OK saves them, then Cist reads what the window shows
+    ''' and it is closed. A window that the card shows modeless is acted on once it stands. Returns the
+    ''' texts of the message boxes.
+    ''' </summary>
+    Private Shared Function Znovu(Of T As Form)(Otevrit As Action, Nastavit As Action(Of T), OK As String, Cist As Action(Of T)) As List(Of String)
+        Dim Zpravy As New List(Of String)
+        For Each Krok As Action(Of T) In {Sub(f As T)
+                                              Nastavit(f)
+                                              Klik(Find(Of Control)(f, OK))
+                                          End Sub,
+                                          Sub(f As T)
+                                              Cist(f)
+                                              f.Close()
+                                          End Sub}
+            Zpravy.AddRange(Okna(Sub()
+                                     Otevrit()
+                                     Dim Okno = Application.OpenForms.OfType(Of T).LastOrDefault(Function(x) Not x.Modal)
+                                     If Okno IsNot Nothing Then Krok(Okno)
+                                 End Sub,
+                                 Sub(d) If TypeOf d Is T Then Krok(CType(d, T))))
+        Next
+        Return Zpravy
+    End Function
+
+    ''' <summary>A customer and supplier made through the list's Add (its card saved with both ticked), its card opened from the list.</summary>
+    Private Shared Function NovaKarta(Nazev As String) As Karta_Sidlo
+        MainWindow.RunModule("KONTAKTY_SEZNAM_ALL")
+        Dim Bar = Toolbar(Application.OpenForms.OfType(Of frmPartneri).Last, "IToolbar1")
+        ClickTool(Bar, "Add")
+        Dim Karta = Application.OpenForms.OfType(Of Karta_Sidlo).Last
+        Find(Of Ixleza.Controls.IStandardCheckBox)(Karta, "ChkJeOdberatel").Checked = True
+        Find(Of Ixleza.Controls.IStandardCheckBox)(Karta, "ChkJeDodavatel").Checked = True
+        FillAndSaveCard(Nazev)
+        ClickTool(Bar, "Refresh")
+        Return KartaZeSeznamu(CInt(Sql("SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy=@P0", Nazev)))
+    End Function
+
+    Private Shared Function Combo(f As Form, Name As String) As Infragistics.Win.UltraWinEditors.UltraComboEditor
+        Return Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(f, Name)
+    End Function
+
+    Private Shared Function Zaskrtnuto(f As Form, Name As String) As Ixleza.Controls.IStandardCheckBox
+        Return Find(Of Ixleza.Controls.IStandardCheckBox)(f, Name)
+    End Function
+
+    ''' <summary>
+    ''' The card's tools for the transport (SetOdberatel), the supplier (SetDodavatel) and the e-shop
+    ''' (SetEshop) open with no error box, and what was set and saved in each is shown again.
+    ''' </summary>
+    <Fact>
+    Public Sub KartaPartnera_TransportSupplierAndEshopToolsShowWhatWasSaved()
+        Dim Karta = NovaKarta("Test 046 Nástroje")
+        Dim Bar = Toolbar(Karta, "UltraToolbarsManager1")
+        Dim Ulozeno As New List(Of Object), Precteno As New List(Of Object)
+        Assert.Empty(Znovu(Of Frm_Obchodni_Odberatel)(Sub() ClickTool(Bar, "SetOdberatel"),
+                                                      Sub(f)
+                                                          Zaskrtnuto(f, "ChkDopravaDen_1").Checked = True
+                                                          Combo(f, "CboDoprava_1").SelectedIndex = Combo(f, "CboDoprava_1").Items.Count - 1
+                                                          Ulozeno.AddRange({True, Combo(f, "CboDoprava_1").Text})
+                                                      End Sub, "BtnOK",
+                                                      Sub(f) Precteno.AddRange({Zaskrtnuto(f, "ChkDopravaDen_1").Checked, Combo(f, "CboDoprava_1").Text})))
+        Assert.Empty(Znovu(Of FrmNastaveniDodavatele)(Sub() ClickTool(Bar, "SetDodavatel"),
+                                                      Sub(f) Zaskrtnuto(f, "chkTiskCiziCislo").Checked = True, "BtnOK",
+                                                      Sub(f) Precteno.Add(Zaskrtnuto(f, "chkTiskCiziCislo").Checked)))
+        Assert.Empty(Znovu(Of SetingEshop)(Sub() ClickTool(Bar, "SetEshop"),
+                                           Sub(f)
+                                               Find(Of Control)(f, "TxtEshopHeslo2").Text = "druhe046"
+                                               Zaskrtnuto(f, "chkAdminMode").Checked = True
+                                           End Sub, "BtnOK",
+                                           Sub(f) Precteno.AddRange({Find(Of Control)(f, "TxtEshopHeslo2").Text, Zaskrtnuto(f, "chkAdminMode").Checked})))
+        Assert.Equal(Ulozeno.Concat({True, "druhe046", True}), Precteno)
+    End Sub
+
+    ''' <summary>
+    ''' The card's buttons for invoicing (btnFakturace), EDI (btnEDI) and prices (btnCeny) open with no
+    ''' error box, and what was set and saved in each is shown again: the individual due period, the
+    ''' use of EDI, and the price level (the base level of a new partner selected first).
+    ''' </summary>
+    <Fact>
+    Public Sub KartaPartnera_InvoicingEdiAndPriceButtonsShowWhatWasSaved()
+        Dim Karta = NovaKarta("Test 046 Tlačítka")
+        Dim Precteno As New List(Of Object)
+        Assert.Empty(Znovu(Of frmSetFakturace)(Sub() Klik(Find(Of Control)(Karta, "btnFakturace")),
+                                               Sub(f)
+                                                   Find(Of RadioButton)(f, "Opt_Splatnost_Individual").Checked = True
+                                                   Find(Of NumericUpDown)(f, "TxtSplatnost").Value = 21
+                                               End Sub, "btnAccept",
+                                               Sub(f) Precteno.AddRange({Find(Of RadioButton)(f, "Opt_Splatnost_Individual").Checked, Find(Of NumericUpDown)(f, "TxtSplatnost").Text})))
+        Assert.Empty(Znovu(Of frmEDIConfig)(Sub() Klik(Find(Of Control)(Karta, "btnEDI")),
+                                            Sub(f) Zaskrtnuto(f, "chkUseEDI").Checked = True, "btnAccept",
+                                            Sub(f) Precteno.Add(Zaskrtnuto(f, "chkUseEDI").Checked)))
+        Assert.Empty(Znovu(Of frmSlevy)(Sub() Klik(Find(Of Control)(Karta, "btnCeny")),
+                                        Sub(f)
+                                            Precteno.Add(Combo(f, "CboCenovaSkupina").Text)
+                                            Dim Hladina = Combo(f, "CboCenovaSkupina")
+                                            Hladina.SelectedIndex = Hladina.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) i.DisplayText = "Velkoobchod")
+                                        End Sub, "BtnOK",
+                                        Sub(f) Precteno.Add(Combo(f, "CboCenovaSkupina").Text)))
+        Assert.Equal(New Object() {True, "21", True, "<základní>", "Velkoobchod"}, Precteno)
+    End Sub
+
+    ''' <summary>An individual price added on the card's prices (btnCeny, tab Ceník: Add_IndivCena) is listed among the partner's individual prices.</summary>
+    <Fact>
+    Public Sub KartaPartnera_IndividualPriceAddedIsListed()
+        Dim Karta = NovaKarta("Test 046 Ceník")
+        Dim Skupina = CInt(Sql("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T046C', 1); SELECT SCOPE_IDENTITY()"))
+        Dim Produkt = CInt(Sql("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent, ID_Level) VALUES ('T046C', @P0, 2); SELECT SCOPE_IDENTITY()", Skupina))
+        Dim Ceny As frmSlevy = Nothing
+        Dim Chyby As New List(Of String)
+        Chyby.AddRange(Okna(Sub()
+                              Klik(Find(Of Control)(Karta, "btnCeny"))
+                              Ceny = Application.OpenForms.OfType(Of frmSlevy).Last
+                              Dim Taby = Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(Ceny, "tbNastaveniCen")
+                              Taby.SelectedTab = Taby.Tabs("cenik")
+                              ClickTool(Toolbar(Find(Of Kontakty_IndivCeny)(Ceny, "Kontakty_IndivCeny1"), "UltraToolbarsManager1"), "Add")
+                          End Sub,
+                          Sub(d)
+                              Dim Vyber = Find(Of Core.ctlProductGroup)(d, "CtlProductGroup1")
+                              Vyber.GroupCode = "T046C"
+                              Vyber.Hledat()
+                              Find(Of Ixleza.Controls.INumericEditor)(d, "nm_Cena").Value = 150
+                              Try
+                                  Klik(Find(Of Control)(d, "BtnOK"))
+                              Catch ex As TargetInvocationException
+                                  ' A save that throws leaves the window open.
+                                  Chyby.Add(ex.InnerException.Message)
+                                  d.Dispose()
+                              End Try
+                          End Sub))
+        Assert.Empty(Chyby)
+        Dim R = Rows(Find(Of Core.IxleZaGrid)(Find(Of Kontakty_IndivCeny)(Ceny, "Kontakty_IndivCeny1"), "Grd"), "ID_Produkt", Produkt).Single
+        Assert.Equal(150, CDbl(R.Cells("Cena").Value))
+        Ceny.Close()
+    End Sub
 
     <Fact>
     Public Sub KartaPartnera_IndividualOrderSettingsSavedShownAgainAndRead()

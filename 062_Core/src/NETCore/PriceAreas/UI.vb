@@ -2,9 +2,10 @@ Namespace NETCore.PriceAreas
 ''' <summary>Vyber cenove oblasti (regionalniho ceniku, GLOBAL_PriceAreas).</summary>
 Public Class UI
 
-    Friend Shared Sub Naplnit(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Sql As String, ByVal IDSelected As Integer)
+    ''' <summary>Polozky dotazu (ID, nazev), napred zakladni s ID Zakladni (-1; u hladin 0).</summary>
+    Friend Shared Sub Naplnit(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Sql As String, ByVal IDSelected As Integer, Optional ByVal Zakladni As Integer = -1)
         Cbo.Items.Clear()
-        Cbo.Items.Add(-1, Ixleza.Controls.TSaver.TranslateObject("<základní>"))
+        Cbo.Items.Add(Zakladni, Ixleza.Controls.TSaver.TranslateObject("<základní>"))
         Dim cm As New SqlCommand(Sql, Database.Connection)
         Dim rd As SqlDataReader = Nothing
         Try

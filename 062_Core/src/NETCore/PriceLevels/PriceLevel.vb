@@ -32,8 +32,9 @@ End Class
 ''' <summary>Vyber cenove hladiny.</summary>
 Public Class UI
 
+    ''' <summary>Hladiny s napred zakladni hladinou 0 (bez hladiny; tak ji cte Partner.CenovaHladina i SKLAD_Produkty_Ceny.ID_Hladina).</summary>
     Public Shared Sub FillListOfPriceLevels(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer)
-        PriceAreas.UI.Naplnit(Cbo, "SELECT ID, Nazev FROM GLOBAL_CenoveHladiny ORDER BY Nazev", IDSelected)
+        PriceAreas.UI.Naplnit(Cbo, "SELECT ID, Nazev FROM GLOBAL_CenoveHladiny ORDER BY Nazev", IDSelected, 0)
     End Sub
 
     ''' <summary>Okno s vyberem hladiny; vraci vybrane ID, nebo -1 pri zruseni.</summary>

@@ -23,8 +23,8 @@ Partial Public Class Vydejka
         If Not StornoValidation(ID) Then Return -1
         Dim IDStorno As Integer = Create(Session, IDOdberatel(ID), IDPrijemce(ID), Enums.DruhVydeje.BeznyVydej, IDSklad(ID), False, -1)
         If IDStorno < 1 Then Return -1
-        Prikaz("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi, Mnozstvi_Vydej, Cena_MJ, Cena_Celkem, Cena_Celkem_PoSleve) " &
-               "SELECT @P0, ID_Produkt, ID_SkladKarta, ID_MJ, -Mnozstvi, -Mnozstvi_Vydej, Cena_MJ, -Cena_Celkem, -Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID_Prijemka=@P1", IDStorno, ID)
+        Prikaz("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Produkt, ID_SkladKarta, ID_MJ, Mnozstvi_Vydej, Cena_MJ, Cena_Celkem, Cena_Celkem_PoSleve) " &
+               "SELECT @P0, ID_Produkt, ID_SkladKarta, ID_MJ, -Mnozstvi_Vydej, Cena_MJ, -Cena_Celkem, -Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID_Prijemka=@P1", IDStorno, ID)
         Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@P0 AND P.ID_SkladKarta=SKLAD_Karty.ID),0) " &
                "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0)", ID)
         Prikaz("UPDATE DOKLADY_Prijemky SET StornoDocument=1 WHERE ID=@P0", IDStorno)
@@ -80,7 +80,7 @@ Partial Public Class Vydejka
     ''' <summary>Ceny polozek vydejky ID z prodejnich cen skladovych karet (Cena_Prodejni) po zmene odberatele.</summary>
     Public Shared Sub UpdateItemsPrice(ByVal ID As Integer)
         Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ=isnull((SELECT TOP 1 C.Cena_Prodejni FROM SKLAD_Karty K JOIN SKLAD_Produkty_Ceny C ON C.ID_Produkt=K.ID_Produkt WHERE K.ID=DOKLADY_Polozky.ID_SkladKarta), Cena_MJ) WHERE ID_Prijemka=@P0", ID)
-        Prikaz("UPDATE DOKLADY_Polozky SET Cena_Celkem=Cena_MJ*Mnozstvi, Cena_Celkem_PoSleve=Cena_MJ*Mnozstvi WHERE ID_Prijemka=@P0", ID)
+        Prikaz("UPDATE DOKLADY_Polozky SET Cena_Celkem=Cena_MJ*Mnozstvi_Vydej, Cena_Celkem_PoSleve=Cena_MJ*Mnozstvi_Vydej WHERE ID_Prijemka=@P0", ID)
     End Sub
 
     ''' <summary>Puvodni (vydany) doklad prvni polozky vydejky ID (DOKLADY_Polozky.ID_Doklad_2); -1 zadny.</summary>
