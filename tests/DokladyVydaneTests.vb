@@ -89,11 +89,14 @@ Public Class DokladyVydaneTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Opens the document of row R (double-click) in its editor, error boxes shown, and runs Krok on the editor.</summary>
-    Private Shared Sub Otevrit(F As Form, R As UltraGridRow, Krok As Action(Of Form))
+    ''' <summary>
+    ''' Opens the document of row R (double-click) in its editor, error boxes shown, and runs the first
+    ''' of Kroky on the editor, the others on the windows it opens in turn.
+    ''' </summary>
+    Private Shared Sub Otevrit(F As Form, R As UltraGridRow, ParamArray Kroky() As Action(Of Form))
         Core.[Shared].ErrorHandler.IsUiEnabled = True
         Try
-            Dialogy(Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Core.IxleZaGrid)(F, "Grd"), {New DataGridViewCellEventArgs(0, R.Index)}), Krok)
+            Dialogy(Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Core.IxleZaGrid)(F, "Grd"), {New DataGridViewCellEventArgs(0, R.Index)}), Kroky)
         Finally
             Core.[Shared].ErrorHandler.IsUiEnabled = False
         End Try
@@ -409,8 +412,7 @@ Public Class DokladyVydaneTests
         MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
         Application.DoEvents()
         Using F = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
-            Dim R = Najit(F, "T052E-13")
-            Dialogy(Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Core.IxleZaGrid)(F, "Grd"), {New DataGridViewCellEventArgs(0, R.Index)}),
+            Otevrit(F, Najit(F, "T052E-13"),
                     Sub(Editor)
                         Dim Polozky = Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(Editor, "Synaptic_Vydej_Polozky1")
                         VydejkaEditorTests.ClickTool(Polozky, "VypocetCenyUprava")
@@ -460,19 +462,19 @@ Public Class DokladyVydaneTests
             Otevrit(F, Najit(F, "T052E-16"),
                     Sub(Editor)
                         Dim Polozky = Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(Editor, "Polozky")
-                        Dialogy(Sub() VydejkaEditorTests.ClickTool(Polozky, "AddEditor"),
-                                Sub(Vyber)
-                                    Dim Prodane = Find(Of Core.IxleZaGrid)(Vyber, "Grd")
-                                    Cekej(Function() Prodane.Rows.Count = 1)
-                                    Prodane.Rows(0).Selected = True
-                                    Find(Of Ixleza.Controls.INumericEditor)(Vyber, "nmProcenta").Value = Procenta
-                                    Klik(Find(Of Control)(Vyber, "btnAdd"))
-                                    Klik(Find(Of Control)(Vyber, "BtnStorno"))
-                                End Sub)
+                        VydejkaEditorTests.ClickTool(Polozky, "AddEditor")
                         Dim Grd = Find(Of Core.IxleZaGrid)(Polozky, "Grd")
                         Cekej(Function() Grd.Rows.Count = 1)
                         Radky = {CDbl(Grd.Rows(0).Cells("Mnozstvi_Vydej").Value), CDbl(Grd.Rows(0).Cells("Cena_MJ_PoSleve").Value)}
                         Klik(Find(Of Control)(Editor, "BtnStorno"))
+                    End Sub,
+                    Sub(Vyber)
+                        Dim Prodane = Find(Of Core.IxleZaGrid)(Vyber, "Grd")
+                        Cekej(Function() Prodane.Rows.Count = 1)
+                        Prodane.Rows(0).Selected = True
+                        Find(Of Ixleza.Controls.INumericEditor)(Vyber, "nmProcenta").Value = Procenta
+                        Klik(Find(Of Control)(Vyber, "btnAdd"))
+                        Klik(Find(Of Control)(Vyber, "BtnStorno"))
                     End Sub)
         End Using
         Value("DELETE FROM DOKLADY_Prijemky WHERE ID=@ID", Vydejka)
