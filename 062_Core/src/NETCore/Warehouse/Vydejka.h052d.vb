@@ -87,9 +87,7 @@ Partial Public Class Vydejka
         Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ=isnull((SELECT TOP 1 C.Cena_Prodejni FROM SKLAD_Karty K JOIN SKLAD_Produkty_Ceny C ON C.ID_Produkt=K.ID_Produkt WHERE K.ID=DOKLADY_Polozky.ID_SkladKarta " &
                "AND C.ID_Hladina=@P1 AND isnull(C.ID_Area,-1)=@P2), Cena_MJ) WHERE ID_Prijemka=@P0", ID, Partneri.Partner.CenovaHladina(IDPartner), Partneri.Partner.CenovaOblast(IDPartner))
         Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ_PoSleve=Cena_MJ, Sleva_Procenta=0 WHERE ID_Prijemka=@P0", ID)
-        For Each Polozka As DataRow In Database.Tabulka("SELECT ID FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", "@ID", ID).Rows
-            Doklady.Vydane.Polozka.PrepocetCastekPolozky(CInt(Polozka("ID")), True)
-        Next
+        Doklady.Vydane.Polozka.PrepocetCastekPolozky(ID, True, "ID_Prijemka")
     End Sub
 
     ''' <summary>Puvodni (vydany) doklad prvni polozky vydejky ID (DOKLADY_Polozky.ID_Doklad_2); -1 zadny.</summary>

@@ -109,12 +109,12 @@ Partial Public Class Polozka
     ''' polozce: s CiziKurzem nejprve ceny za MJ v mene dokladu (_Cizi) z cen v zakladni mene kurzem
     ''' polozky (Kurz, bez kurzu 1; deli se, s RateDivide nasobi), pak v obou menach s vydanym
     ''' mnozstvim castky celkem pred slevou a po sleve, sleva castkou a DPH sazby polozky (DPHSazba)
-    ''' za MJ (zakladni mena) a celkem.
+    ''' za MJ (zakladni mena) a celkem. Se Sloupec (napr. ID_Prijemka) vsechny polozky, jejichz Sloupec je ID.
     ''' </summary>
-    Public Shared Sub PrepocetCastekPolozky(ByVal ID As Integer, ByVal CiziKurzem As Boolean)
+    Public Shared Sub PrepocetCastekPolozky(ByVal ID As Integer, ByVal CiziKurzem As Boolean, Optional ByVal Sloupec As String = "ID")
         If CiziKurzem Then
             Dim Kurz As String = If(Core.Setting.SettingForMenaKurz.RateDivide, " * ", " / ") & "CASE WHEN isnull(Kurz,0)=0 THEN 1 ELSE Kurz END"
-            Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ_Cizi=isnull(Cena_MJ,0)" & Kurz & ", Cena_MJ_PoSleve_Cizi=isnull(Cena_MJ_PoSleve,0)" & Kurz & " WHERE ID=@P0", ID)
+            Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ_Cizi=isnull(Cena_MJ,0)" & Kurz & ", Cena_MJ_PoSleve_Cizi=isnull(Cena_MJ_PoSleve,0)" & Kurz & " WHERE " & Sloupec & "=@P0", ID)
         End If
         Dim Sloupce As New List(Of String) From {"Cena_MJ_DPH=isnull(Cena_MJ_PoSleve,0) * isnull(DPHSazba,0) / 100"}
         For Each Mena As String In {"", "_Cizi"}
@@ -124,7 +124,7 @@ Partial Public Class Polozka
             Sloupce.Add("Sleva_Castka" & Mena & "=isnull(Mnozstvi_Vydej,0) * (" & Cena & " - " & PoSleve & ")")
             Sloupce.Add("Cena_Celkem_DPH" & Mena & "=isnull(Mnozstvi_Vydej,0) * " & PoSleve & " * isnull(DPHSazba,0) / 100")
         Next
-        Prikaz("UPDATE DOKLADY_Polozky SET " & String.Join(", ", Sloupce) & " WHERE ID=@P0", ID)
+        Prikaz("UPDATE DOKLADY_Polozky SET " & String.Join(", ", Sloupce) & " WHERE " & Sloupec & "=@P0", ID)
     End Sub
 
     ''' <summary>
