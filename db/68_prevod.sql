@@ -57,7 +57,9 @@ GO
 
 CREATE TABLE DOKLADY_CIS_Druh_Prijmu (
     ID int PRIMARY KEY,
-    Nazev nvarchar(100) NULL
+    Nazev nvarchar(100) NULL,
+    Popis nvarchar(255) NULL,
+    Statistiky int NULL
 )
 GO
 

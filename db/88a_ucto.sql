@@ -213,9 +213,9 @@ CREATE TABLE UCTO_CIS_Predmet_Plneni (ID int PRIMARY KEY, Kod nvarchar(10) NULL,
 GO
 CREATE TABLE UCTO_CIS_Rezim_Plneni (ID int PRIMARY KEY, Kod nvarchar(10) NULL, Typ nvarchar(255) NULL)
 GO
-CREATE TABLE UCTO_CIS_ZDPH (ID int PRIMARY KEY, Kod nvarchar(10) NULL)
+CREATE TABLE UCTO_CIS_ZDPH (ID int PRIMARY KEY, Kod nvarchar(10) NULL, Typ nvarchar(100) NULL)
 GO
-CREATE TABLE UCTO_CIS_Pomer (ID int PRIMARY KEY, Kod nvarchar(10) NULL)
+CREATE TABLE UCTO_CIS_Pomer (ID int PRIMARY KEY, Kod nvarchar(10) NULL, Typ nvarchar(100) NULL)
 GO
 CREATE TABLE UCTO_CIS_Uzemni_Pracoviste (_c_pracufo nvarchar(10) PRIMARY KEY, _c_ufo nvarchar(10) NULL, _nazu_pracufo nvarchar(255) NULL)
 GO
@@ -229,9 +229,9 @@ INSERT INTO UCTO_CIS_Uzemni_Pracoviste (_c_pracufo, _c_ufo, _nazu_pracufo) VALUE
 GO
 INSERT INTO UCTO_CIS_Rezim_Plneni (ID, Kod, Typ) VALUES (1, '0', N'běžné plnění'), (2, '1', N'zvláštní režim')
 GO
-INSERT INTO UCTO_CIS_ZDPH (ID, Kod) VALUES (1, 'N'), (2, 'A')
+INSERT INTO UCTO_CIS_ZDPH (ID, Kod, Typ) VALUES (1, 'N', N'bez opravy podle § 44'), (2, 'A', N'oprava podle § 44 ZDPH')
 GO
-INSERT INTO UCTO_CIS_Pomer (ID, Kod) VALUES (1, 'N'), (2, 'A')
+INSERT INTO UCTO_CIS_Pomer (ID, Kod, Typ) VALUES (1, 'N', N'nárok na odpočet v plné výši'), (2, 'A', N'nárok na odpočet v poměrné výši')
 GO
 -- Groups of states the sections go by (1 home country, 2 other member states, 3 third countries) and
 -- the seeded states' groups (Czech Republic, Slovakia: 90_seed.sql).

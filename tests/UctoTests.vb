@@ -520,6 +520,22 @@ Public Class UctoTests
         End Try
     End Sub
 
+    ''' <summary>A new statement of this month made in window F through its tool "Nová"; returns its ID.</summary>
+    Private Shared Function NoveHlaseni(F As frmKontrolniHlaseni) As Integer
+        ' No manual totals of section C: the editors stand at 0 (the stand-in's editor starts empty).
+        For Each Pole In {"ZS", "SS"}
+            Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmZaklady_Dane_A4_A5_" & Pole & "Rucni").Value = 0
+            Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmZaklady_Dane_B2_B3_" & Pole & "Rucni").Value = 0
+        Next
+        WithDialog(Of frmNove)(Sub() ClickTool(Find(Of ctlHlavni)(F, "CtlHlavni"), "Nová"),
+                               Sub(Dlg)
+                                   Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cboRok").Value = Now.Year
+                                   Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboMesic").Value = Now.Month
+                                   Find(Of Ixleza.Controls.IStandardButton)(Dlg, "BtnOK").PerformClick()
+                               End Sub)
+        Return F.IDKh
+    End Function
+
     <Fact>
     Public Sub KONTROLNI_HLASENI_ANewStatementSortsTheMonthsIssuedInvoicesIntoSectionsA4AndA5()
         Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC, Stat) VALUES (N'Odběratel KH test', 'CZ11223344', 5); SELECT SCOPE_IDENTITY()"))
@@ -536,18 +552,7 @@ Public Class UctoTests
             ' The month's bounds are text that the Czech system reads as dates.
             Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
             Using F = Open(New frmKontrolniHlaseni)
-                ' No manual totals of section C: the editors stand at 0 (the stand-in's editor starts empty).
-                For Each Pole In {"ZS", "SS"}
-                    Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmZaklady_Dane_A4_A5_" & Pole & "Rucni").Value = 0
-                    Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmZaklady_Dane_B2_B3_" & Pole & "Rucni").Value = 0
-                Next
-                WithDialog(Of frmNove)(Sub() ClickTool(Find(Of ctlHlavni)(F, "CtlHlavni"), "Nová"),
-                                       Sub(Dlg)
-                                           Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cboRok").Value = Now.Year
-                                           Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboMesic").Value = Now.Month
-                                           Find(Of Ixleza.Controls.IStandardButton)(Dlg, "BtnOK").PerformClick()
-                                       End Sub)
-                Hlaseni = F.IDKh
+                Hlaseni = NoveHlaseni(F)
             End Using
             Assert.Equal(Now.Month, CInt(Value("SELECT Mesic FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)))
             Assert.Equal("4", Value("SELECT convert(varchar(10), ID_Sekce) FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=" & Hlaseni & " AND ID_Dokladu=@ID", Doklady(0)))
@@ -560,6 +565,45 @@ Public Class UctoTests
             For Each ID In Doklady
                 Value("DELETE FROM DOKLADY_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", ID)
             Next
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub KONTROLNI_HLASENI_TheB2ToolsGiveALineItsSection44MarkAndRatio()
+        Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC, Stat) VALUES (N'Dodavatel KH test', 'CZ55667788', 5); SELECT SCOPE_IDENTITY()"))
+        ' A received invoice over 10 000 with VAT goes to B2.
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, Datum_Prijeti, ID_Kontakt, ID_TypDokladu, ID_DruhDokladu, ID_TypCeny) VALUES ('FP-KH-B2', getdate(), getdate(), @ID, 1, 1, 1); SELECT SCOPE_IDENTITY()", Partner))
+        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, DPHSazba, Cena_Celkem_PoSleve, Cena_Celkem_DPH) VALUES (@ID, 21, 20000, 4200)", Doklad)
+        Dim Hlaseni As Integer = -1
+        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+            Using F = Open(New frmKontrolniHlaseni)
+                Hlaseni = NoveHlaseni(F)
+                Dim B2 = Find(Of ctlB2)(F, "CtlB2")
+                ' Each picker lists its codes with their text; the line picked in B2 gets the code "A".
+                For Each Popisek In {"§44 ZDPH", "Použít poměr"}
+                    Find(Of UltraGrid)(B2, "GrdB2").Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID_Doklad").Value) = Doklad).Selected = True
+                    Dim Texty As New List(Of String)
+                    Assert.Equal({"Hotovo"}, ErrorBoxes(Sub() ClickTool(B2, Popisek),
+                                                        Sub(Dlg)
+                                                            Dim Kody = Find(Of UltraGrid)(Dlg, "Grd").Rows.Cast(Of UltraGridRow)
+                                                            Find(Of UltraGrid)(Dlg, "Grd").Selected.Rows.Clear()
+                                                            Texty.AddRange(Kody.Select(Function(r) CStr(r.Cells("Typ").Value)))
+                                                            Dim A = Kody.FirstOrDefault(Function(r) CStr(r.Cells("Kod").Value) = "A")
+                                                            If A Is Nothing Then Dlg.Close() : Return
+                                                            A.Selected = True
+                                                            Find(Of Ixleza.Controls.IStandardButton)(Dlg, "BtnOK").PerformClick()
+                                                        End Sub))
+                    Assert.Equal(2, Texty.Where(Function(t) t <> "").Count())
+                Next
+            End Using
+            Assert.Equal("2 2", Value("SELECT convert(varchar(10), IsZDPH) + ' ' + convert(varchar(10), IsPomer) FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Sekce=7 AND ID_Kontrolni_Hlaseni=" & Hlaseni & " AND ID_Dokladu=@ID", Doklad))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Kultura
+            Value("DELETE FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=@ID; DELETE FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)
+            Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
             Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
         End Try
     End Sub
