@@ -53,7 +53,7 @@ GO
 -- sp_DOKLADY_Storno(@ID, @IDUzivatel, @Duvod, @Krok): one step of cancelling issued document @ID,
 -- as Doklad_Storno runs them in order (the detach path runs 2, 4 and 5 after unlinking the
 -- delivery notes and their items itself); the caller recalculates the document afterwards.
---   1  the document's delivery notes are cancelled
+--   1  the document's delivery notes are cancelled, their posted items' quantity back on the cards
 --   2  the document is marked cancelled, by whom, when and why
 --   3  the items that came from a delivery note go back: no quantity, no amount
 --   4  the document's other items lose their quantity and amount
@@ -62,6 +62,10 @@ create or replace function dbo.sp_doklady_storno(p_id integer, p_iduzivatel inte
 language plpgsql as $$
 begin
     if p_krok = 1 then
+        update dbo.sklad_karty k set mj_fifo = coalesce(k.mj_fifo, 0) + p.mnozstvi
+        from (select i.id_skladkarta, sum(coalesce(i.mnozstvi_vydej, 0)) as mnozstvi from dbo.doklady_polozky i join dbo.doklady_prijemky v on v.id = i.id_prijemka
+              where v.id_doklad = $1 and coalesce(v.je_storno, 0) = 0 and i.prijmutonasklad = 1 group by i.id_skladkarta) p
+        where k.id = p.id_skladkarta;
         update dbo.doklady_prijemky set je_storno = 1 where id_doklad = $1;
     elsif p_krok = 2 then
         update dbo.doklady set je_storno = 1, je_storno_datum = now(), je_storno_uzivatel = $2, je_storno_duvod = $3 where doklady.id = $1;

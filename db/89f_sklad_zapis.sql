@@ -1,7 +1,8 @@
 -- The stock rule of an item posted to stock (052 ctlPolozkyVydejky.ZapsatPolozku, Core
 -- Doklady.Vydane.Doklad.ZapsatNaSklad set PrijmutoNaSklad = 1): its stock card's MJ_FIFO goes up by
 -- Mnozstvi_Prijem and down by Mnozstvi_Vydej. An issue larger than the card holds is refused with
--- the marker ##TR_2001##, which 038 Database.SQLErrToText turns into the program's message.
+-- the marker ##TR_2001##, which 038 Database.SQLErrToText turns into the program's message. An item
+-- inserted posted (Core Warehouse.Prijemka, 032's transfer documents) moves its card in that code.
 CREATE TRIGGER TR_DOKLADY_Polozky_NaSklad ON DOKLADY_Polozky AFTER UPDATE AS
 BEGIN
     SET NOCOUNT ON

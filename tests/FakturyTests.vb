@@ -4,7 +4,8 @@ Imports Core.Login.Enums
 ''' <summary>
 ''' 052 Vydej, issued invoices, on the SQL Server stand-in: an invoice of two items for a partner,
 ''' cancelled in the storno dialog (Doklad_Storno: sp_DOKLADY_Storno step by step, the items kept in
-''' the removed-items list), and the dialog's refusals of a paid invoice and of an empty reason.
+''' the removed-items list, the cancelled delivery notes' stock given back), and the dialog's
+''' refusals of a paid invoice and of an empty reason.
 ''' </summary>
 <Collection("Start")>
 Public Class FakturyTests
@@ -150,6 +151,30 @@ Public Class FakturyTests
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND Mnozstvi_Vydej<>0", ID)))
         ' The items as they were stay in the removed-items list.
         Assert.Equal(250.0, CDbl(Value("SELECT sum(Cena_Celkem_PoSleve) FROM DOKLADY_Polozky_Storno WHERE ID_Doklad=@ID", ID)))
+    End Sub
+
+    ''' <summary>
+    ''' Storno of an invoice written off the card (Doklad.ZapsatNaSklad, 10 to 8) cancels its delivery
+    ''' note and gives its 2 pieces back to the card.
+    ''' </summary>
+    <Fact>
+    Public Sub Storno_CancelledDeliveryNoteGivesItsStockBack()
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (2, N'T052F-S') SELECT SCOPE_IDENTITY()"))
+        Dim Karta = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO) VALUES (1, @ID, 10) SELECT SCOPE_IDENTITY()", Produkt))
+        Try
+            Dim ID = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.IDPartner = Partner, .IDPrijemce = Partner})
+            Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, ID, Produkt, -1, -1, 2, "", 40, 100, 100, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+            Assert.True(Core.NETCore.Doklady.Vydane.Doklad.ZapsatNaSklad(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, ID, False))
+            Assert.Equal(8.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+            Stornovat(ID, "Zboží nepřevzato").Dispose()
+            Assert.Equal(1, CInt(Value("SELECT Je_Storno FROM DOKLADY_Prijemky WHERE ID_Doklad=@ID", ID)))
+            Assert.Equal(10.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+        Finally
+            Value("DELETE FROM DOKLADY_Prijemky WHERE ID IN (SELECT ID_Prijemka FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID)", Karta)
+            Value("DELETE FROM DOKLADY_Polozky WHERE ID_SkladKarta=@ID", Karta)
+            Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", Karta)
+            Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID", Produkt)
+        End Try
     End Sub
 
     ''' <summary>

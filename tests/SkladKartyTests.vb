@@ -5,9 +5,10 @@ Imports Infragistics.Win.UltraWinGrid
 ''' <summary>
 ''' 008 Sklad's screens on the SQL Server stand-in: SKLAD_PODKARTY, the stock-card list of the
 ''' session's warehouse (frmList_Karty: stock, reservations, what is free; a card deleted only
-''' without movements), and EXPEDICE, the dispatch preparation
-''' (PripravaVydeje with the order list pv_Objednavky and the order detail pv_Detail), which issues
-''' a customer order's items to be dispatched on a delivery note (Core Warehouse.Vydejka.CreateFromOrder).
+''' without movements; the card's check of its stock against its movements, tools_FIFO_Recount),
+''' and EXPEDICE, the dispatch preparation (PripravaVydeje with the order list pv_Objednavky and the
+''' order detail pv_Detail), which issues a customer order's items to be dispatched on a delivery
+''' note (Core Warehouse.Vydejka.CreateFromOrder).
 ''' </summary>
 <Collection("Start")>
 Public Class SkladKartyTests
@@ -38,6 +39,9 @@ Public Class SkladKartyTests
         Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
         Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=100008001")
         Value("DELETE FROM SKLAD_Produkty_Ceny WHERE ID_Produkt=@ID", Produkt)
+        Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", Odberatel)
+        Value("DELETE FROM DOKLADY_Prevody WHERE ID IN (SELECT ID_Prevod FROM DOKLADY_Prevody_Polozky WHERE Z_ID_SkladKarta=@ID)", Karta)
+        Value("DELETE FROM DOKLADY_Prevody_Polozky WHERE Z_ID_SkladKarta=@ID", Karta)
     End Sub
 
     Private Shared Sub WaitFor(Done As Func(Of Boolean))
@@ -136,6 +140,69 @@ Public Class SkladKartyTests
         End Using
         Assert.Equal(1, CInt(Value("SELECT count(*) FROM SKLAD_Karty WHERE ID=@ID", Karta)))
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Karty WHERE ID=@ID", Prazdna)))
+    End Sub
+
+    ''' <summary>
+    ''' The stock card's tool tools_FIFO_Recount, the card opened by a double-click in SKLAD_PODKARTY
+    ''' (PCLKarty, inside the main window); returns the texts of the message boxes it shows.
+    ''' </summary>
+    Private Function KontrolaKarty() As List(Of String)
+        Core.NETCore.Warehouse.SkladoveKarty.Karta.SetNew(IxleZa.Sklad.PCLKarty.GetNew)
+        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        Using F = SeznamKaret()
+            Dim Grd = Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1")
+            WaitFor(Function() Radek(Grd, Karta) IsNot Nothing)
+            Radek(Grd, Karta).Selected = True
+            GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grd, {New DataGridViewCellEventArgs(0, Radek(Grd, Karta).Index)})
+        End Using
+        Using K = Application.OpenForms.OfType(Of IxleZa.Sklad.frmSkladovaKarta).Last
+            Return ErrorBoxes(Sub() ClickTool(K, "tools_FIFO_Recount"))
+        End Using
+    End Function
+
+    ''' <summary>A posted receipt of Mnozstvi pieces on the card (Core Warehouse.Prijemka, as 009's frmFastAdd and 061 write it).</summary>
+    Private Sub Prijem(Mnozstvi As Double)
+        Dim ID = Core.NETCore.Warehouse.Prijemka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Odberatel, -1, Core.NETCore.Warehouse.Enums.DruhPrijmu.BeznyPrijem, Now)
+        Assert.True(Core.NETCore.Warehouse.Prijemka.CreateItem(ID, Produkt, Karta, 1, Mnozstvi, "", 20, 20, 0) > 0)
+    End Sub
+
+    ''' <summary>
+    ''' After the program's postings the card's check agrees and changes nothing: a receipt of 10, an
+    ''' invoice's write-off of 2 (Doklad.ZapsatNaSklad), an issue note of 2 posted and cancelled
+    ''' (Vydejka.Storno, as Vydejka_Storno), a transfer of 3 to another warehouse (Transfer.CreateItem,
+    ''' as 009's frmPrevodChyb), a received invoice's item of 5 not taken in and a credit note's item
+    ''' of -2 (CopyItemOut, as 052's credit-note editor) leave 5.
+    ''' </summary>
+    <Fact>
+    Public Sub SkladovaKarta_FIFORecountAgreesAfterThePostings()
+        Dim S = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Value("UPDATE SKLAD_Karty SET MJ_FIFO=0 WHERE ID=@ID", Karta)
+        Prijem(10)
+        Dim Faktura = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.IDPartner = Odberatel, .IDPrijemce = Odberatel})
+        Dim Polozka = Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(S, Faktura, Produkt, -1, -1, 2, "", 40, 100, 100, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+        Assert.True(Core.NETCore.Doklady.Vydane.Doklad.ZapsatNaSklad(S, Faktura, False))
+        Dim Vydejka = Core.NETCore.Warehouse.Vydejka.Create(S, Odberatel, Odberatel, Core.NETCore.Warehouse.Enums.DruhVydeje.VydejkaMaterial, 1, False, -1)
+        Assert.True(Core.NETCore.Warehouse.Vydejka.CreateItem(S, Vydejka, Produkt, Karta, 1, 2, "", 40, 60, 60, 1, 0, False, -1, True) > 0)
+        Assert.True(Core.NETCore.Warehouse.Vydejka.Storno(Vydejka, "Zákazník odstoupil", True))
+        Core.NETCore.Warehouse.Transfer.CreateItem(S, Core.NETCore.Warehouse.Transfer.Create(S, 1, 2, ""), Karta, 1, 2, 3, "")
+        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_SkladKarta, Mnozstvi_Prijem, PrijmoutNaSklad) VALUES (-1, 1, @ID, " & Karta & ", 5, 1)", Produkt)
+        Dim Dobropis = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.DruhDokladu = Core.NETCore.Doklady.Vydane.Enums.Druhy.Dobropis, .IDPartner = Odberatel, .IDPrijemce = Odberatel})
+        Core.NETCore.Doklady.Vydane.Polozka.CopyItemOut(S, Polozka, Dobropis, True, 0, -1, -1, 2)
+        Assert.Equal(5.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+
+        Assert.Equal({"Stav karet souhlasí s jejich pohyby."}, KontrolaKarty())
+        Assert.Equal(5.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+    End Sub
+
+    ''' <summary>A card whose stock was changed by hand (7 against a receipt of 10) is reported and set to 10.</summary>
+    <Fact>
+    Public Sub SkladovaKarta_FIFORecountSetsAChangedCardToItsMovements()
+        Value("UPDATE SKLAD_Karty SET MJ_FIFO=0 WHERE ID=@ID", Karta)
+        Prijem(10)
+        Value("UPDATE SKLAD_Karty SET MJ_FIFO=7 WHERE ID=@ID", Karta)
+        Assert.Equal({"Stav karet nesouhlasí s pohyby (karta: stav / pohyby):" & vbCrLf & Karta & ": 7 / 10" & Environment.NewLine}, KontrolaKarty())
+        Assert.Equal(10.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
     End Sub
 
     Private Shared Sub ClickTool(Owner As Control, Key As String)

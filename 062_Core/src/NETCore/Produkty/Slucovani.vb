@@ -5,14 +5,15 @@ Public Class Slucovani
 
     ''' <summary>
     ''' Slouci kartu IDKartaSloucit (produkt IDProduktSloucit) do karty IDKartaPonechat: jeji pohyby
-    ''' (DOKLADY_Polozky) prejdou na ponechanou kartu a jeji produkt, zustatek se pricte a karta se
-    ''' smaze. S Ucto prejdou na ponechany produkt i ostatni polozky dokladu produktu; s Archivovat
-    ''' se slouceny produkt archivuje.
+    ''' (DOKLADY_Polozky, DOKLADY_Prevody_Polozky) prejdou na ponechanou kartu a jeji produkt, zustatek
+    ''' se pricte a karta se smaze. S Ucto prejdou na ponechany produkt i ostatni polozky dokladu
+    ''' produktu (na svych kartach); s Archivovat se slouceny produkt archivuje.
     ''' </summary>
     Public Shared Sub SloucitKarty(ByVal IDKartaPonechat As Integer, ByVal IDProduktSloucit As Integer, ByVal IDKartaSloucit As Integer, ByVal Ucto As Boolean, ByVal Archivovat As Boolean)
         If IDKartaPonechat = IDKartaSloucit Then Exit Sub
         Dim cm As New SqlCommand("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@Sloucit),0) WHERE ID=@Ponechat; " &
-                                 "UPDATE DOKLADY_Polozky SET ID_SkladKarta=@Ponechat, ID_Produkt=(SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@Ponechat) WHERE ID_SkladKarta=@Sloucit OR (@Ucto=1 AND ID_Produkt=@Produkt); " &
+                                 "UPDATE DOKLADY_Polozky SET ID_SkladKarta=CASE WHEN ID_SkladKarta=@Sloucit THEN @Ponechat ELSE ID_SkladKarta END, ID_Produkt=(SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@Ponechat) WHERE ID_SkladKarta=@Sloucit OR (@Ucto=1 AND ID_Produkt=@Produkt); " &
+                                 "UPDATE DOKLADY_Prevody_Polozky SET Z_ID_SkladKarta=@Ponechat WHERE Z_ID_SkladKarta=@Sloucit; UPDATE DOKLADY_Prevody_Polozky SET C_ID_SkladKarta=@Ponechat WHERE C_ID_SkladKarta=@Sloucit; " &
                                  "DELETE FROM SKLAD_Karty WHERE ID=@Sloucit; " &
                                  "UPDATE SKLAD_Produkty SET Archivace=1 WHERE ID=@Produkt AND @Archivovat=1", Database.Connection)
         Try

@@ -1,7 +1,11 @@
 Namespace NETCore.ServiceTools
 ''' <summary>
-''' Servisni kontroly skladu: souhlas stavu skladove karty (SKLAD_Karty.MJ_FIFO) s jejimi pohyby
-''' (DOKLADY_Polozky: prijem Mnozstvi_Prijem, vydej Mnozstvi_Vydej).
+''' Servisni kontroly skladu: souhlas stavu skladove karty (SKLAD_Karty.MJ_FIFO) s pohyby, ktere ji
+''' zmenily: zapsane polozky dokladu (DOKLADY_Polozky s PrijmutoNaSklad = 1: prijem Mnozstvi_Prijem,
+''' vydej Mnozstvi_Vydej) mimo polozky stornovanych vydejek (storno je vratilo) a polozky prevodu,
+''' ktere Transfer zapsal bez skladovych dokladu (DOKLADY_Prevody_Polozky bez ID_Vydejka, s
+''' Mnozstvi_Prijem: ze zdrojove karty Mnozstvi, na cilovou Mnozstvi_Prijem); prevod 032 ma sve
+''' zapsane polozky na vydejce a prijemce.
 ''' </summary>
 Public Class UIServiceTools
 
@@ -17,7 +21,10 @@ Public Class UIServiceTools
     Public Shared Sub ShowFIFOConsistencyCheck(ByVal Opravit As Boolean, ByVal IDKarty As List(Of Integer))
         Dim Rozdily As New System.Text.StringBuilder
         For Each ID As Integer In IDKarty
-            Dim cm As New SqlCommand("SELECT isnull(K.MJ_FIFO,0) AS Stav, (SELECT isnull(sum(isnull(P.Mnozstvi_Prijem,0) - isnull(P.Mnozstvi_Vydej,0)),0) FROM DOKLADY_Polozky P WHERE P.ID_SkladKarta=K.ID) AS Pohyby FROM SKLAD_Karty K WHERE K.ID=@ID", Database.Connection)
+            Dim cm As New SqlCommand("SELECT isnull(K.MJ_FIFO,0) AS Stav, (SELECT isnull(sum(isnull(P.Mnozstvi_Prijem,0) - isnull(P.Mnozstvi_Vydej,0)),0) FROM DOKLADY_Polozky P LEFT JOIN DOKLADY_Prijemky V ON V.ID=P.ID_Prijemka " &
+                                     "WHERE P.ID_SkladKarta=K.ID AND P.PrijmutoNaSklad=1 AND isnull(V.Je_Storno,0)=0) + " &
+                                     "(SELECT isnull(sum(CASE WHEN T.C_ID_SkladKarta=K.ID THEN T.Mnozstvi_Prijem ELSE 0 END - CASE WHEN T.Z_ID_SkladKarta=K.ID THEN isnull(T.Mnozstvi,0) ELSE 0 END),0) FROM DOKLADY_Prevody_Polozky T " &
+                                     "WHERE K.ID IN (T.Z_ID_SkladKarta, T.C_ID_SkladKarta) AND isnull(T.ID_Vydejka,0)<1 AND T.Mnozstvi_Prijem IS NOT NULL) AS Pohyby FROM SKLAD_Karty K WHERE K.ID=@ID", Database.Connection)
             Dim Stav, Pohyby As Double
             Try
                 cm.Parameters.AddWithValue("@ID", ID)

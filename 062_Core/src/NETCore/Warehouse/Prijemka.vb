@@ -76,13 +76,14 @@ Public Class Prijemka
 
     ''' <summary>
     ''' Zapise polozku dokladu (prijem nebo vydej v MJ) a pohyb na skladove karte: stav MJ_FIFO se
-    ''' zvysi o prijem a snizi o vydej (jen s NaKartu), prijem prepocte skladovou cenu karty (vazeny prumer).
+    ''' zvysi o prijem a snizi o vydej (jen s NaKartu, polozka je pak zapsana: PrijmutoNaSklad = 1), prijem
+    ''' prepocte skladovou cenu karty (vazeny prumer).
     ''' </summary>
     Friend Shared Function ZapsatPolozku(ByVal IDDoklad As Integer, ByVal IDProdukt As Integer, ByVal IDSkladKarta As Integer, ByVal IDMJ As Integer,
                                          ByVal Prijem As Double, ByVal Vydej As Double, ByVal Poznamka As String, ByVal Cena As Double, Optional ByVal NaKartu As Boolean = True) As Integer
         If IDDoklad < 1 OrElse (Prijem = 0 AndAlso Vydej = 0) Then Return -1
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJednotka, Mnozstvi_Prijem, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Poznamka) " &
-                                 "VALUES (@Doklad, 1, @Produkt, @Karta, @MJ, @Prijem, @Vydej, @Cena, @Cena, @Celkem, @Poznamka) SELECT SCOPE_IDENTITY() " &
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJednotka, Mnozstvi_Prijem, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Poznamka, PrijmutoNaSklad) " &
+                                 "VALUES (@Doklad, 1, @Produkt, @Karta, @MJ, @Prijem, @Vydej, @Cena, @Cena, @Celkem, @Poznamka, @NaKartu) SELECT SCOPE_IDENTITY() " &
                                  "UPDATE SKLAD_Karty SET FIFO_Cena = CASE WHEN @Prijem > 0 AND isnull(MJ_FIFO,0) + @Prijem > 0 THEN (CASE WHEN isnull(MJ_FIFO,0) > 0 THEN MJ_FIFO ELSE 0 END * isnull(FIFO_Cena,0) + @Prijem * @Cena) / (CASE WHEN isnull(MJ_FIFO,0) > 0 THEN MJ_FIFO ELSE 0 END + @Prijem) ELSE FIFO_Cena END, " &
                                  "MJ_FIFO = isnull(MJ_FIFO,0) + @Prijem - @Vydej WHERE ID=@Karta AND @NaKartu=1", Database.Connection)
         Try

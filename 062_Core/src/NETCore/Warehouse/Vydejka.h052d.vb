@@ -17,7 +17,8 @@ Partial Public Class Vydejka
 
     ''' <summary>
     ''' Storno doklad vydejky ID: nova vydejka tehoz odberatele se zapornymi mnozstvimi jejich polozek
-    ''' (vraci je na skladove karty), puvodni vydejka se oznaci stornovanou; vraci ID storno dokladu.
+    ''' (zapsane polozky vraci na skladove karty), puvodni vydejka se oznaci stornovanou; vraci ID storno
+    ''' dokladu.
     ''' </summary>
     Public Shared Function CreateStornoDocument(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer) As Integer
         If Not StornoValidation(ID) Then Return -1
@@ -25,7 +26,7 @@ Partial Public Class Vydejka
         If IDStorno < 1 Then Return -1
         Prikaz("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Produkt, ID_SkladKarta, ID_MJednotka, Mnozstvi_Vydej, Cena_MJ, Cena_Celkem, Cena_Celkem_PoSleve) " &
                "SELECT @P0, ID_Produkt, ID_SkladKarta, ID_MJednotka, -Mnozstvi_Vydej, Cena_MJ, -Cena_Celkem, -Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID_Prijemka=@P1", IDStorno, ID)
-        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@P0 AND P.ID_SkladKarta=SKLAD_Karty.ID),0) " &
+        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@P0 AND P.ID_SkladKarta=SKLAD_Karty.ID AND P.PrijmutoNaSklad=1),0) " &
                "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0)", ID)
         Prikaz("UPDATE DOKLADY_Prijemky SET StornoDocument=1 WHERE ID=@P0", IDStorno)
         Prikaz("UPDATE DOKLADY_Prijemky SET Je_Storno=1, Je_Storno_Datum=getdate(), Je_Storno_Uzivatel=@P1 WHERE ID=@P0", ID, CurrentConnection.mdCurrent.User.ID)
@@ -33,22 +34,23 @@ Partial Public Class Vydejka
     End Function
 
     ''' <summary>
-    ''' Smaze vydejku ID s jejimi polozkami a vydane mnozstvi vrati na skladove karty. Vyfakturovanou
-    ''' vydejku nesmaze; vraci True, kdyz ji smazal.
+    ''' Smaze vydejku ID s jejimi polozkami a mnozstvi zapsanych polozek nestornovane vydejky vrati na
+    ''' skladove karty (stornovana je uz vratila). Vyfakturovanou vydejku nesmaze; vraci True, kdyz ji
+    ''' smazal.
     ''' </summary>
     Public Shared Function Delete(ByVal ID As Integer) As Boolean
         If Val(Prikaz("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0 AND isnull(ID_Doklad,0)>0", ID) & "") > 0 Then Return False
-        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@P0 AND P.ID_SkladKarta=SKLAD_Karty.ID),0) " &
-               "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0)", ID)
+        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@P0 AND P.ID_SkladKarta=SKLAD_Karty.ID AND P.PrijmutoNaSklad=1),0) " &
+               "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0) AND NOT EXISTS (SELECT ID FROM DOKLADY_Prijemky WHERE ID=@P0 AND Je_Storno=1)", ID)
         Prikaz("DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0", ID)
         Prikaz("DELETE FROM DOKLADY_Prijemky WHERE ID=@P0", ID)
         Return True
     End Function
 
-    ''' <summary>Odebere polozku IDPolozka z vydejky a jeji vydane mnozstvi vrati na skladovou kartu.</summary>
+    ''' <summary>Odebere polozku IDPolozka z vydejky a mnozstvi zapsane polozky nestornovane vydejky vrati na skladovou kartu.</summary>
     Public Shared Sub DeleteItem(ByVal IDPolozka As Integer, ByVal Dotaz As Boolean)
-        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT isnull(Mnozstvi_Vydej,0) FROM DOKLADY_Polozky WHERE ID=@P0),0) " &
-               "WHERE ID=(SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID=@P0)", IDPolozka)
+        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT isnull(Mnozstvi_Vydej,0) FROM DOKLADY_Polozky WHERE ID=@P0 AND PrijmutoNaSklad=1),0) " &
+               "WHERE ID=(SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID=@P0) AND NOT EXISTS (SELECT V.ID FROM DOKLADY_Prijemky V JOIN DOKLADY_Polozky P ON P.ID_Prijemka=V.ID WHERE P.ID=@P0 AND V.Je_Storno=1)", IDPolozka)
         Prikaz("DELETE FROM DOKLADY_Polozky WHERE ID=@P0", IDPolozka)
     End Sub
 
