@@ -205,6 +205,34 @@ Public Class SkladKartyTests
         Assert.Equal(10.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
     End Sub
 
+    ''' <summary>
+    ''' SKLAD_PODKARTY's NavrhnoutPrevod proposes a transfer of the chosen card's stock to the warehouse
+    ''' picked in Core's chooser: the item goes from the card to the product's card there (made anew).
+    ''' </summary>
+    <Fact>
+    Public Sub SkladPodkarty_NavrhnoutPrevod_ProposesTheCardsStockForTheChosenWarehouse()
+        Dim Sklad = CInt(Value("INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Stredisko, Number, Name, Archivace, IsMainStock) VALUES (1, N'T08K', N'Sklad T008K', 0, 0); SELECT SCOPE_IDENTITY()"))
+        Try
+            Using F = SeznamKaret()
+                Dim Grd = Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1")
+                WaitFor(Function() Radek(Grd, Karta) IsNot Nothing)
+                Radek(Grd, Karta).Selected = True
+                Assert.Empty(ErrorBoxes(Sub() ClickTool(F, "NavrhnoutPrevod"),
+                                        Sub(Dlg)
+                                            Dim Sklady = Dlg.Controls.OfType(Of ListBox).SingleOrDefault
+                                            If Sklady IsNot Nothing Then Sklady.SelectedItem = Sklady.Items.Cast(Of KeyValuePair(Of Integer, String)).FirstOrDefault(Function(i) i.Key = Sklad)
+                                            If Sklady IsNot Nothing AndAlso Sklady.SelectedItem IsNot Nothing Then Dlg.Controls.OfType(Of Button).Single.PerformClick() Else Dlg.Close()
+                                        End Sub))
+            End Using
+            For Each Okno In Application.OpenForms.OfType(Of IxleZa.Prevod.FrmPrevod).ToList
+                Okno.Close()
+            Next
+            Assert.Equal("4 " & Sklad, Value("SELECT convert(varchar(10), P.Mnozstvi) + ' ' + convert(varchar(10), C.ID_Sklad) FROM DOKLADY_Prevody_Polozky P JOIN SKLAD_Karty C ON C.ID=P.C_ID_SkladKarta AND C.ID_Produkt=" & Produkt & " WHERE P.Z_ID_SkladKarta=@ID", Karta))
+        Finally
+            Value("DELETE FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Sklad)
+        End Try
+    End Sub
+
     Private Shared Sub ClickTool(Owner As Control, Key As String)
         Dim Bar = DirectCast(Owner.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
         GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
