@@ -220,8 +220,9 @@ Public Class SkladKartyTests
                 Assert.Empty(ErrorBoxes(Sub() ClickTool(F, "NavrhnoutPrevod"),
                                         Sub(Dlg)
                                             Dim Sklady = Dlg.Controls.OfType(Of ListBox).SingleOrDefault
-                                            If Sklady IsNot Nothing Then Sklady.SelectedItem = Sklady.Items.Cast(Of KeyValuePair(Of Integer, String)).FirstOrDefault(Function(i) i.Key = Sklad)
-                                            If Sklady IsNot Nothing AndAlso Sklady.SelectedItem IsNot Nothing Then Dlg.Controls.OfType(Of Button).Single.PerformClick() Else Dlg.Close()
+                                            If Sklady Is Nothing Then Dlg.Close() : Return
+                                            Sklady.SelectedIndex = Sklady.Items.Cast(Of KeyValuePair(Of Integer, String)).ToList.FindIndex(Function(i) i.Key = Sklad)
+                                            Dlg.Controls.OfType(Of Button).Single.PerformClick()
                                         End Sub))
             End Using
             For Each Okno In Application.OpenForms.OfType(Of IxleZa.Prevod.FrmPrevod).ToList

@@ -26,8 +26,7 @@ Partial Public Class Vydejka
         If IDStorno < 1 Then Return -1
         Prikaz("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Produkt, ID_SkladKarta, ID_MJednotka, Mnozstvi_Vydej, Cena_MJ, Cena_Celkem, Cena_Celkem_PoSleve) " &
                "SELECT @P0, ID_Produkt, ID_SkladKarta, ID_MJednotka, -Mnozstvi_Vydej, Cena_MJ, -Cena_Celkem, -Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID_Prijemka=@P1", IDStorno, ID)
-        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@P0 AND P.ID_SkladKarta=SKLAD_Karty.ID AND P.PrijmutoNaSklad=1),0) " &
-               "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0)", ID)
+        VratitZapsaneNaSklad(ID)
         Prikaz("UPDATE DOKLADY_Prijemky SET StornoDocument=1 WHERE ID=@P0", IDStorno)
         Prikaz("UPDATE DOKLADY_Prijemky SET Je_Storno=1, Je_Storno_Datum=getdate(), Je_Storno_Uzivatel=@P1 WHERE ID=@P0", ID, CurrentConnection.mdCurrent.User.ID)
         Return IDStorno
@@ -40,12 +39,17 @@ Partial Public Class Vydejka
     ''' </summary>
     Public Shared Function Delete(ByVal ID As Integer) As Boolean
         If Val(Prikaz("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0 AND isnull(ID_Doklad,0)>0", ID) & "") > 0 Then Return False
-        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@P0 AND P.ID_SkladKarta=SKLAD_Karty.ID AND P.PrijmutoNaSklad=1),0) " &
-               "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0) AND NOT EXISTS (SELECT ID FROM DOKLADY_Prijemky WHERE ID=@P0 AND Je_Storno=1)", ID)
+        If Val(Prikaz("SELECT count(*) FROM DOKLADY_Prijemky WHERE ID=@P0 AND Je_Storno=1", ID) & "") = 0 Then VratitZapsaneNaSklad(ID)
         Prikaz("DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0", ID)
         Prikaz("DELETE FROM DOKLADY_Prijemky WHERE ID=@P0", ID)
         Return True
     End Function
+
+    ''' <summary>Vrati vydane mnozstvi zapsanych polozek (PrijmutoNaSklad = 1) vydejky ID na jejich skladove karty.</summary>
+    Private Shared Sub VratitZapsaneNaSklad(ByVal ID As Integer)
+        Prikaz("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@P0 AND P.ID_SkladKarta=SKLAD_Karty.ID AND P.PrijmutoNaSklad=1),0) " &
+               "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@P0)", ID)
+    End Sub
 
     ''' <summary>Odebere polozku IDPolozka z vydejky a mnozstvi zapsane polozky nestornovane vydejky vrati na skladovou kartu.</summary>
     Public Shared Sub DeleteItem(ByVal IDPolozka As Integer, ByVal Dotaz As Boolean)

@@ -181,10 +181,7 @@ Public Class Vydejka
     ''' </summary>
     Public Shared Function Storno(ByVal ID As Integer, ByVal Duvod As String, ByVal VratitNaSklad As Boolean) As Boolean
         If Database.Execute("UPDATE DOKLADY_Prijemky SET Je_Storno=1, Je_Storno_Datum=getdate(), Je_Storno_Uzivatel=@U, Je_Storno_Duvod=@Duvod WHERE ID=@ID AND isnull(Je_Storno,0)=0", "@U", CurrentConnection.mdCurrent.User.ID, "@Duvod", Duvod & "", "@ID", ID) < 1 Then Return False
-        If VratitNaSklad Then
-            Database.Execute("UPDATE SKLAD_Karty SET MJ_FIFO = isnull(MJ_FIFO,0) + isnull((SELECT sum(isnull(P.Mnozstvi_Vydej,0)) FROM DOKLADY_Polozky P WHERE P.ID_Prijemka=@ID AND P.ID_SkladKarta=SKLAD_Karty.ID AND P.PrijmutoNaSklad=1),0) " &
-                             "WHERE ID IN (SELECT ID_SkladKarta FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID)", "@ID", ID)
-        End If
+        If VratitNaSklad Then VratitZapsaneNaSklad(ID)
         Return True
     End Function
 
