@@ -244,9 +244,10 @@ GO
 
 -- PostgreSQL
 -- Columns of the documents and their lines that the control statement reads (price type of a
--- document, a line's VAT rate and tax, the rounding line of a document's VAT) and advance
--- payments' tax documents; the issued and received documents' parts may add them as well.
-alter table dbo.doklady add column if not exists id_typceny integer;
+-- document, 0 "s DPH" where nothing sets it, as 052's Rozpis_DPH starts; a line's VAT rate and
+-- tax, the rounding line of a document's VAT) and advance payments' tax documents; the issued and
+-- received documents' parts may add them as well.
+alter table dbo.doklady add column if not exists id_typceny integer default 0;
 alter table dbo.doklady_polozky add column if not exists dphsazba double precision;
 alter table dbo.doklady_polozky add column if not exists cena_celkem_dph double precision;
 alter table dbo.doklady_dph add column if not exists isrounding integer;

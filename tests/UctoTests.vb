@@ -572,9 +572,13 @@ Public Class UctoTests
     <Fact>
     Public Sub KONTROLNI_HLASENI_TheB2ToolsGiveALineItsSection44MarkAndRatio()
         Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC, Stat) VALUES (N'Dodavatel KH test', 'CZ55667788', 5); SELECT SCOPE_IDENTITY()"))
-        ' A received invoice over 10 000 with VAT goes to B2.
-        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, Datum_Prijeti, ID_Kontakt, ID_TypDokladu, ID_DruhDokladu, ID_TypCeny) VALUES ('FP-KH-B2', getdate(), getdate(), @ID, 1, 1, 1); SELECT SCOPE_IDENTITY()", Partner))
-        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, DPHSazba, Cena_Celkem_PoSleve, Cena_Celkem_DPH) VALUES (@ID, 21, 20000, 4200)", Doklad)
+        ' Received invoices with no price type, as the program makes them: one over 10 000 with VAT goes to B2, one under it to B3.
+        Dim Doklady As New List(Of Integer)
+        For Each Castka In {20000, 400}
+            Doklady.Add(CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, Datum_Prijeti, ID_Kontakt, ID_TypDokladu, ID_DruhDokladu) VALUES ('FP-KH-" & Castka & "', getdate(), getdate(), @ID, 1, 1); SELECT SCOPE_IDENTITY()", Partner)))
+            Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, DPHSazba, Cena_Celkem_PoSleve, Cena_Celkem_DPH) VALUES (@ID, 21, " & Castka & ", " & Castka * 21 \ 100 & ")", Doklady.Last())
+        Next
+        Dim Doklad = Doklady(0)
         Dim Hlaseni As Integer = -1
         Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
         Try
@@ -600,10 +604,13 @@ Public Class UctoTests
                 Next
             End Using
             Assert.Equal("2 2", Value("SELECT convert(varchar(10), IsZDPH) + ' ' + convert(varchar(10), IsPomer) FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Sekce=7 AND ID_Kontrolni_Hlaseni=" & Hlaseni & " AND ID_Dokladu=@ID", Doklad))
+            Assert.Equal("8", Value("SELECT convert(varchar(10), ID_Sekce) FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=" & Hlaseni & " AND ID_Dokladu=@ID", Doklady(1)))
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = Kultura
             Value("DELETE FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=@ID; DELETE FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)
-            Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+            For Each ID In Doklady
+                Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", ID)
+            Next
             Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
         End Try
     End Sub
