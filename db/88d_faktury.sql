@@ -55,8 +55,9 @@ GO
 -- delivery notes and their items itself); the caller recalculates the document afterwards.
 --   1  the document's delivery notes are cancelled, their posted items' quantity back on the cards
 --   2  the document is marked cancelled, by whom, when and why
---   3  the items that came from a delivery note go back: no quantity, no amount
---   4  the document's other items lose their quantity and amount
+--   3  the items that came from a delivery note go back: no quantity, no amount (base and VAT,
+--      in the home and the document's currency, as the recalculation sums them)
+--   4  the document's other items lose their quantity and amounts likewise
 --   5  the deposits deducted on the document are released
 create or replace function dbo.sp_doklady_storno(p_id integer, p_iduzivatel integer, p_duvod text, p_krok integer) returns void
 language plpgsql as $$
@@ -70,9 +71,11 @@ begin
     elsif p_krok = 2 then
         update dbo.doklady set je_storno = 1, je_storno_datum = now(), je_storno_uzivatel = $2, je_storno_duvod = $3 where doklady.id = $1;
     elsif p_krok = 3 then
-        update dbo.doklady_polozky set mnozstvi_vydej = 0, cena_celkem_posleve = 0 where id_doklad = $1 and coalesce(id_prijemka, 0) > 0;
+        update dbo.doklady_polozky set mnozstvi_vydej = 0, cena_celkem_posleve = 0, cena_celkem_dph = 0, cena_celkem_posleve_cizi = 0, cena_celkem_dph_cizi = 0
+        where id_doklad = $1 and coalesce(id_prijemka, 0) > 0;
     elsif p_krok = 4 then
-        update dbo.doklady_polozky set mnozstvi_vydej = 0, cena_celkem_posleve = 0 where id_doklad = $1;
+        update dbo.doklady_polozky set mnozstvi_vydej = 0, cena_celkem_posleve = 0, cena_celkem_dph = 0, cena_celkem_posleve_cizi = 0, cena_celkem_dph_cizi = 0
+        where id_doklad = $1;
     elsif p_krok = 5 then
         delete from dbo.doklady_vazby_zalohy where id_doklad = $1;
     end if;

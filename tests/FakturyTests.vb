@@ -139,18 +139,36 @@ Public Class FakturyTests
         Assert.Single(Shown)
     End Sub
 
+    ''' <summary>
+    ''' Storno of an invoice of one taxed item (2 x 150 at the 21 % rate of the product's group, 300 + 63):
+    ''' the invoice is cancelled, its amounts in both currencies, amount to pay and VAT row come out 0,
+    ''' and the item stays as it was in the removed-items list.
+    ''' </summary>
     <Fact>
     Public Sub Storno_CancelsTheInvoiceAndEmptiesItsItems()
-        Dim ID = Faktura()
-        Assert.Equal(250.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
-        Stornovat(ID, "Chybně vystaveno").Dispose()
-        Assert.Equal(1, CInt(Value("SELECT Je_Storno FROM DOKLADY WHERE ID=@ID", ID)))
-        Assert.Equal("Chybně vystaveno", CStr(Value("SELECT Je_Storno_Duvod FROM DOKLADY WHERE ID=@ID", ID)))
-        Assert.Equal(1, CInt(Value("SELECT Je_Storno_Uzivatel FROM DOKLADY WHERE ID=@ID", ID)))
-        Assert.Equal(0.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", ID)))
-        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND Mnozstvi_Vydej<>0", ID)))
-        ' The items as they were stay in the removed-items list.
-        Assert.Equal(250.0, CDbl(Value("SELECT sum(Cena_Celkem_PoSleve) FROM DOKLADY_Polozky_Storno WHERE ID_Doklad=@ID", ID)))
+        Dim Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_SazbaDPH) VALUES (1, N'T052F-DPH', 1) SELECT SCOPE_IDENTITY()"))
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, @ID, N'T052F-DPH') SELECT SCOPE_IDENTITY()", Skupina))
+        Try
+            Dim ID = NovaFaktura()
+            Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, ID, Produkt, -1, -1, 2, "", 0, 150, 150, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+            Core.NETCore.Doklady.Vydane.Doklad.PrepocetDokladu(ID)
+            ' Total and amount to pay, in the home and the document's currency.
+            Dim Castky = Function() String.Join("|", {"Castka_Celkem", "Castka", "Castka_Celkem_Cizi", "Castka_Cizi"}.Select(Function(c) CDbl(Value("SELECT " & c & " FROM DOKLADY WHERE ID=@ID", ID))))
+            Dim RadekDPH = "SELECT string_agg(concat(Sazba, ':', Zaklad, '+', Dan, '=', sDani), ' ') FROM DOKLADY_DPH WHERE ID_Doklad=@ID"
+            Assert.Equal("363|363|363|363", Castky())
+            Assert.Equal("21.00:300.00+63.00=363.00", CStr(Value(RadekDPH, ID)))
+            Stornovat(ID, "Chybně vystaveno").Dispose()
+            Assert.Equal(1, CInt(Value("SELECT Je_Storno FROM DOKLADY WHERE ID=@ID", ID)))
+            Assert.Equal("Chybně vystaveno", CStr(Value("SELECT Je_Storno_Duvod FROM DOKLADY WHERE ID=@ID", ID)))
+            Assert.Equal(1, CInt(Value("SELECT Je_Storno_Uzivatel FROM DOKLADY WHERE ID=@ID", ID)))
+            Assert.Equal("0|0|0|0", Castky())
+            Assert.Equal("21.00:0.00+0.00=0.00", CStr(Value(RadekDPH, ID)))
+            Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID AND Mnozstvi_Vydej<>0", ID)))
+            ' The item as it was stays in the removed-items list.
+            Assert.Equal("2|300", CStr(Value("SELECT concat(Mnozstvi_Vydej, '|', Cena_Celkem_PoSleve) FROM DOKLADY_Polozky_Storno WHERE ID_Doklad=@ID", ID)))
+        Finally
+            Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID OR ID_Parent=@ID", Skupina)
+        End Try
     End Sub
 
     ''' <summary>
