@@ -28,6 +28,8 @@ Public Class VydejDokladyTests
     Private Kod As String
     ''' <summary>The VAT rate (GLOBAL_DPH_Sazby.ID) that the text item's dialog picks.</summary>
     Private Sazba As Integer = 1
+    ''' <summary>What is done in any other window; without it the window is noted and closed.</summary>
+    Private Jine As Action(Of Form)
     Private ReadOnly Predtim As IxlezaInterface_Doklady = Doklad.GetNew
 
     Public Sub New(Fixture As StartFixture)
@@ -43,6 +45,7 @@ Public Class VydejDokladyTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Dim Doklady = "(SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")"
         Value("DELETE FROM DOKLADY_PrijmoveDoklady WHERE ID_Doklad IN " & Doklady)
+        Value("DELETE FROM DOKLADY_VAZBY_Zalohy WHERE ID_Doklad IN " & Doklady)
         Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN " & Doklady)
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN " & Doklady)
         Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", Partner)
@@ -109,6 +112,8 @@ Public Class VydejDokladyTests
             f.DialogResult = DialogResult.Yes
         ElseIf f.GetType.Namespace = "IxleZa.Vydej" AndAlso f.GetType.Name.StartsWith("Doklad_") Then
             Editor(f)
+        ElseIf Jine IsNot Nothing Then
+            Jine(f)
         Else
             Zpravy.Add(f.GetType.Name & ": " & f.Text)
             f.Close()
@@ -385,5 +390,48 @@ Public Class VydejDokladyTests
         Finally
             Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt=@ID; DELETE FROM SKLAD_Produkty WHERE ID=@ID", Produkt)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' An advance invoice of 363 made through PCLDoklady.Add, then an invoice of 363 whose advances list
+    ''' (Zalohy1) tool Add opens AddZaloha: the advance picked in its document field gives rate 1 and its
+    ''' home amount; 200 typed and OK save the deduction, and the invoice's amount to pay drops to 163.
+    ''' </summary>
+    <Fact>
+    Public Sub Add_InvoiceDeductsAnAdvanceInvoiceAtRateOne()
+        Volba = "Opt_Type_2"
+        Editor = Sub(f)
+                     PolozkaAPoznamka(f, "Polozky", "Záloha")
+                     Find(Of Button)(f, "BtnOK").PerformClick()
+                 End Sub
+        Ridit(Sub() Doklad.GetNew.Add(Partner))
+        Dim Zaloha = Novy()
+        Dim Vybrano As String = Nothing, KUhrade As String = Nothing
+        Jine = Sub(f)
+                   If TypeOf f Is IxleZa.Vydej.AddZaloha Then
+                       Find(Of Core.AX_Doklad)(f, "AX_Doklad1").GetDoklad()
+                       Vybrano = Find(Of Control)(f, "nmKurz").Text & " " & Find(Of Control)(f, "nmCastka").Text
+                       Find(Of Control)(f, "nmCastkaCizi").Text = "200"
+                       Find(Of Button)(f, "BtnOK").PerformClick()
+                   Else
+                       Dim Grd = f.Controls.OfType(Of DataGridView).Single
+                       Grd.CurrentCell = Grd.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells("ID").Value) = Zaloha).Cells(0)
+                       f.Controls.OfType(Of Button).Single.PerformClick()
+                   End If
+               End Sub
+        Volba = "Opt_Type_1"
+        Editor = Sub(f)
+                     PolozkaAPoznamka(f, "Synaptic_Vydej_Polozky1", "Odpočet zálohy")
+                     VydejkaEditorTests.ClickTool(Find(Of IxleZa.Vydej.Zalohy)(f, "Zalohy1"), "Add")
+                     KUhrade = Trim(Find(Of Control)(Find(Of IxleZa.Vydej.Rozpis_DPH)(f, "Rozpis_DPH1"), "nm_Castka_kUhrade").Text)
+                     Find(Of Button)(f, "BtnOK").PerformClick()
+                 End Sub
+        Ridit(Sub() Doklad.GetNew.Add(Partner))
+        Dim Faktura = Novy()
+        Assert.Equal("1 363", Vybrano)
+        Assert.Equal("200|200|1", CStr(Value("SELECT concat(Castka, '|', Castka_Cizi, '|', Kurz) FROM DOKLADY_VAZBY_Zalohy WHERE ID_Doklad=@ID AND ID_Zaloha=" & Zaloha, Faktura)))
+        Assert.Equal("163,00", KUhrade)
+        Assert.Equal(163.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", Faktura)))
+        Assert.Empty(Zpravy)
     End Sub
 End Class

@@ -75,12 +75,13 @@ Public Class Doklad
 
     ''' <summary>
     ''' Zalozi vydany doklad (DOKLADY, typ vydane) druhu a partnera dle Options, na stredisku a sklade
-    ''' relace, s udaji odberatele a prijemce; vraci jeho ID.
+    ''' relace, s udaji odberatele a prijemce, v hlavni obchodni mene s kurzem 1 (cizi mena a kurz
+    ''' puvodniho dokladu, ma-li ji); vraci jeho ID.
     ''' </summary>
     Public Shared Function Create(ByVal Options As CreateOptions) As Integer
         Dim Session = If(Options.CSI, CurrentConnection.mdCurrent.GetCurrentSessionInfo)
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Stredisko, ID_Sklad, ID_Uzivatel, ID_OriginDocument, ID_Mena_Cizi, TypCeny, Castka_Celkem, Datum_Splatnost, Datum_ZdanPlneni, Kurz2, UCT_Mesic, UCT_Rok, ID_Doprava) " &
-                                 "VALUES (@Typ, @Druh, GETDATE(), @Partner, @Prijemce, @Forma, @Stredisko, @Sklad, @Uzivatel, @Origin, (SELECT ID_Mena_Cizi FROM DOKLADY WHERE ID=@Origin), @TypCeny, 0, GETDATE(), GETDATE(), 1, MONTH(GETDATE()), YEAR(GETDATE()), -1) SELECT SCOPE_IDENTITY()", Database.Connection)
+        Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, ID_Kontakt, ID_Prijemce, ID_FormaUhrady, ID_Stredisko, ID_Sklad, ID_Uzivatel, ID_OriginDocument, ID_Mena, ID_Mena_Cizi, Kurz, TypCeny, Castka_Celkem, Datum_Splatnost, Datum_ZdanPlneni, Kurz2, UCT_Mesic, UCT_Rok, ID_Doprava) " &
+                                 "VALUES (@Typ, @Druh, GETDATE(), @Partner, @Prijemce, @Forma, @Stredisko, @Sklad, @Uzivatel, @Origin, @Mena, isnull((SELECT ID_Mena_Cizi FROM DOKLADY WHERE ID=@Origin), @Mena), isnull((SELECT Kurz FROM DOKLADY WHERE ID=@Origin AND ID_Mena_Cizi IS NOT NULL), 1), @TypCeny, 0, GETDATE(), GETDATE(), 1, MONTH(GETDATE()), YEAR(GETDATE()), -1) SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@Typ", CInt(Enums.Typy.Vydane))
             cm.Parameters.AddWithValue("@Druh", CInt(Options.DruhDokladu))
@@ -91,6 +92,7 @@ Public Class Doklad
             cm.Parameters.AddWithValue("@Sklad", Session.IDSklad)
             cm.Parameters.AddWithValue("@Uzivatel", CurrentConnection.mdCurrent.User.ID)
             cm.Parameters.AddWithValue("@Origin", Options.IDOriginDocument)
+            cm.Parameters.AddWithValue("@Mena", Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
             cm.Parameters.AddWithValue("@TypCeny", CInt(Enums.TypCeny.S_Dani))
             Dim NoveID As Integer = CInt(cm.ExecuteScalar)
             ZalozitCustomInfo(NoveID)
