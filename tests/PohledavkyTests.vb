@@ -70,7 +70,7 @@ Public Class PohledavkyTests
     <Fact>
     Public Sub NeplaticiZGeneratoru()
         ' NEPLATICI: the generator makes one claim (document type 6) per debtor and puts the
-        ' overdue invoice in it; the list then shows both debtors.
+        ' overdue invoice in it, for what is left to pay of it; the list then shows both debtors.
         Dim F As New IxleZa.Pohledavky.FrmSeznamNeplaticu
         F.Show()
         Application.DoEvents()
@@ -85,7 +85,8 @@ Public Class PohledavkyTests
         Next
         Seznam.Nacist()
         Dim Grid = Find(Of UltraGrid)(Seznam, "Grd")
-        Assert.NotNull(Radek(Grid, "Test 042 Alfa"))
+        Assert.Equal(1000.0, CDbl(Radek(Grid, "Test 042 Alfa").Cells("Castka_Fakturovano").Value))
+        Assert.Equal(300.0, CDbl(Radek(Grid, "Test 042 Beta").Cells("Castka_Fakturovano").Value))
         Assert.Equal(1, CInt(Radek(Grid, "Test 042 Beta").Cells("PocetBaliku").Value))
     End Sub
 

@@ -34,10 +34,11 @@ Public Class ZapoctyTests
         Partner = Insert("SYSTEM_Kontakty", "INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Mena) VALUES (N'Partner Zápočet', 0, 1)")
         Doklad(1, "FP001-1", 1210)
         Doklad(2, "FV001-1", 605)
-        ' A message box is noted and closed, so no test waits on it.
+        ' A message box is noted and answered Yes (or closed), so no test waits on it.
         AddHandler Watch.Tick, Sub()
                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).ToList
                                        Shown.Add(String.Join(" ", f.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))))
+                                       f.DialogResult = DialogResult.Yes
                                        f.Close()
                                    Next
                                End Sub
@@ -70,7 +71,7 @@ Public Class ZapoctyTests
     ''' <summary>An unpaid invoice of yesterday of type 1 (received) or 2 (issued), in CZK.</summary>
     Private Sub Doklad(Typ As Integer, Cislo As String, Castka As Double)
         Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, Datum_Splatnost, Cislo_Dokladu, ID_Kontakt, ID_Stredisko, ID_Mena, ID_Mena_Cizi, Kurz, Castka, Castka_Cizi, Je_Uhrazeno) " &
-              "VALUES (" & Typ & ", 1, dateadd(day, -1, getdate()), dateadd(day, 10, getdate()), N'" & Cislo & "', " & Partner & ", 1, 1, 1, 1, " & Castka & ", " & Castka & ", 0)")
+              "VALUES (" & Typ & ", 1, dateadd(day, -1, getdate()), dateadd(day, 10, getdate()), N'" & Cislo & "', " & Partner & ", 1, 1, 1, 1, " & Str(Castka) & ", " & Str(Castka) & ", 0)")
     End Sub
 
     Private Shared Sub WaitFor(Done As Func(Of Boolean))
@@ -218,5 +219,21 @@ Public Class ZapoctyTests
                    End Function)
         Assert.Contains("U závazku musí být částka vždy záporné číslo.", Shown.Single)
         Assert.Equal(-1210.0, CDbl(Value("SELECT Castka_Pouzita_Cizi FROM DOKLADY_Zapocty WHERE ID_Zapocet=@ID", ID)))
+    End Sub
+
+    <Fact>
+    Public Sub UhraditDokladyVcetneHaleru()
+        ' An offset of a liability of 444,50 against a receivable of 1 210: "Uhradit doklady" pays
+        ' the liability its 444,50, not 444.
+        Doklad(1, "FP001-2", 444.5)
+        Doklad(2, "FV001-2", 1210)
+        Dim ID = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, Datum_Splatnost, Cislo_Dokladu, ID_Kontakt, ID_Stredisko, ID_Mena, ID_Mena_Cizi, Kurz) " &
+                            "VALUES (3, 15551, getdate(), getdate(), N'ZAP001-Z', @ID, 1, 1, 1, 1); SELECT SCOPE_IDENTITY()", Partner))
+        Value("INSERT INTO DOKLADY_Zapocty (ID_Typ, ID_Zapocet, ID_Doklad, ID_Mena, ID_Mena_Cizi, Castka_Pouzita, Castka_Pouzita_Cizi, Kurz) " &
+              "SELECT ID_TypDokladu, " & ID & ", ID, 1, 1, CASE ID_TypDokladu WHEN 1 THEN -Castka ELSE Castka END, CASE ID_TypDokladu WHEN 1 THEN -Castka ELSE Castka END, 1 " &
+              "FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu IN (N'FP001-2', N'FV001-2')", Partner)
+        Core.NETCore.Doklady.Ostatni.Zapocet.GetNew.Open(ID)
+        Klik(Find(Of Control)(Application.OpenForms.OfType(Of IxleZa.Zapocty.FrmZapocet).Single, "NButton2"))
+        Assert.Equal(444.5, CDbl(Value("SELECT sum(U.Castka) FROM DOKLADY_Uhrady U JOIN DOKLADY D ON D.ID=U.ID_Doklad WHERE D.ID_Kontakt=@ID AND D.Cislo_Dokladu=N'FP001-2'", Partner)))
     End Sub
 End Class

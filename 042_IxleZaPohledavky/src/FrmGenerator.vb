@@ -65,6 +65,7 @@ Public Class FrmGenerator
             Dim dDoslaClenaPred As Double = 30
 
             Dim IDPohl As Integer
+            Dim Castka As Double
             ' The package is created before its invoices are queried, so it exists even if no
             ' invoice is attached afterwards.
             IDPohl = GetIDBalik(IDKontakt)
@@ -78,9 +79,11 @@ Public Class FrmGenerator
             Do While c.Read
                 If Val(c.Item("ID") & "") > 0 Then
                     AddPolozkaBaliku(IDPohl, CInt(c.Item("ID")))
+                    Castka = Castka + NETCore.Doklady.UniversalController.Castka(CInt(c.Item("ID"))).Castka_ZbyvaUhradit
                 End If
             Loop
             NETCore.Database.Close(c, cmd)
+            UlozitCastku(IDPohl, Castka)
         Catch ex As Exception
             ' Errors are caught per customer, so Start goes on with the next customer.
             Ixleza.Controls.UI.MsgboxTranslated("Balík : " & Err.Description, MsgBoxStyle.OkOnly, Nothing, "")

@@ -31,7 +31,7 @@ Public Class Ucty
             For Each v As DataRow In Vypisy.Rows
                 Dim c As String = Cisla(v("CisloUctu") & "")
                 If (Cislo.Length > 0 AndAlso (c = Cislo OrElse c = Cislo & Utils.UtilsString.ExtractNumbers(u.KodBanky))) OrElse (IBAN.Length > 0 AndAlso (c = IBAN OrElse Cisla(v("IBAN") & "") = IBAN)) Then
-                    s.KonecStav = Val(v("Zustatek_Konec") & "")
+                    s.KonecStav = NETCore.Database.cSysnum(v("Zustatek_Konec") & "")
                     s.KonecDatum = CDate(v("Datum_Konec"))
                     Exit For
                 End If

@@ -58,7 +58,7 @@ Public Module Print
     ' oznaci (PrintedOnFiskal, FiskalPrintType = druh); kopie jen posle cislo dokladu a druh kopie.
 
     Private Function CastkaPlatidla(ByVal Platidlo As String, ByVal Castka As Object) As String
-        If Castka Is Nothing OrElse IsDBNull(Castka) OrElse Val(Castka & "") = 0 Then Return Nothing
+        If Castka Is Nothing OrElse IsDBNull(Castka) OrElse CDbl(Castka) = 0 Then Return Nothing
         Return Platidlo & "=" & CDbl(Castka).ToString("0.00", Globalization.CultureInfo.InvariantCulture)
     End Function
 

@@ -81,7 +81,7 @@ Namespace Uhrady
         Dim Cislo As String = NETCore.Doklady.UniversalController.Cislo(IDZapocet)
         For Each r As DataRow In t.Rows
             Create(CInt(r("ID_Doklad")), IDZapocet, NETCore.Payments.Enums.PaymentDocTypes.Zapocet, CInt(NETCore.Payments.Enums.PaymentTypes.Zapocet), CInt(Val(r("ID_Mena_Cizi") & "")),
-                   Math.Abs(CDbl(Val(r("Castka_Pouzita_Cizi") & ""))), Now, "Zápočet " & Cislo, True, CDbl(Val(r("Kurz") & "")), False)
+                   Math.Abs(NETCore.Database.cSysnum(r("Castka_Pouzita_Cizi") & "")), Now, "Zápočet " & Cislo, True, NETCore.Database.cSysnum(r("Kurz") & ""), False)
         Next
     End Sub
 

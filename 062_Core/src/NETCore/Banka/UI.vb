@@ -14,7 +14,7 @@ Public Class UI
     Public Shared Sub Sparovat(ByVal IDPlatba As Integer, ByVal IDDoklad As Integer, ByVal Prepocitat As Boolean, ByVal Dorovnat As Boolean, ByVal UhraditZbytek As Boolean)
         Dim p As DataRow = Platba(IDPlatba)
         If p Is Nothing Then Exit Sub
-        Dim Castka As Double = Math.Abs(Val(p("Castka") & "")) - Math.Abs(Val(p("Sparovano") & ""))
+        Dim Castka As Double = Math.Abs(Database.cSysnum(p("Castka") & "")) - Math.Abs(Database.cSysnum(p("Sparovano") & ""))
         If UhraditZbytek Then Castka = Math.Min(Castka, Doklady.UniversalController.Castka(IDDoklad).Castka_ZbyvaUhradit_Cizi)
         If Castka <= 0 Then Exit Sub
         Core.Uhrady.Uhrada.Create(IDDoklad, IDPlatba, Payments.Enums.PaymentDocTypes.FirmaBP, 1, CInt(Val(p("ID_Mena") & "")), Castka, If(IsDBNull(p("Datum_Splatnost")), Now, CDate(p("Datum_Splatnost"))), "", False, 1, False)

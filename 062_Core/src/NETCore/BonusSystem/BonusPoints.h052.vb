@@ -5,7 +5,7 @@ Partial Public Class BonusPoints
 
     ''' <summary>Body partnera k dispozici: pripsane bez cerpanych.</summary>
     Public Shared Function AvailablePoints(ByVal IDPartner As Integer) As Double
-        Return Val(Database.Scalar("SELECT (SELECT isnull(SUM(Points),0) FROM SYSTEM_Kontakty_BonusPoints WHERE ID_Partner=@ID) - (SELECT isnull(SUM(Points),0) FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner=@ID)", "@ID", IDPartner) & "")
+        Return Database.cSysnum(Database.Scalar("SELECT (SELECT isnull(SUM(Points),0) FROM SYSTEM_Kontakty_BonusPoints WHERE ID_Partner=@ID) - (SELECT isnull(SUM(Points),0) FROM SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner=@ID)", "@ID", IDPartner) & "")
     End Function
 
     ''' <summary>Cerpani Points bodu odberatele dokladu IDDoklad polozkou IDPolozka (sleva, prodej za body).</summary>

@@ -56,7 +56,7 @@ Public Class BonusPoints
             cm.Parameters.AddWithValue("@ID", IDPartner)
             rd = cm.ExecuteReader
             rd.Read()
-            r = New InterfaceDefinition.RALMETECBonusSystem.BonusPoints(Val(rd(0) & ""), Val(rd(1) & ""))
+            r = New InterfaceDefinition.RALMETECBonusSystem.BonusPoints(Database.cSysnum(rd(0) & ""), Database.cSysnum(rd(1) & ""))
         Finally
             Database.Close(rd, cm)
         End Try
@@ -66,7 +66,7 @@ Public Class BonusPoints
             cm.Parameters.AddWithValue("@ID", IDPartner)
             rd = cm.ExecuteReader
             While rd.Read
-                Dim body As Double = Val(rd("Points") & "")
+                Dim body As Double = Database.cSysnum(rd("Points") & "")
                 Dim datum As Date = If(IsDBNull(rd("Date")), Date.MinValue, CDate(rd("Date")))
                 If CInt(rd("Pripsani")) = 1 Then
                     r.ListPoints.Add(New InterfaceDefinition.RALMETECBonusSystem.BonusPoint(CInt(rd("ID")), body, Trim(rd("InfoText") & ""), datum, True))

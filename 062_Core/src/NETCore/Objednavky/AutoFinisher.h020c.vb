@@ -149,11 +149,11 @@ Partial Public Class AutoFinisher
                        ByVal QtyReleasedCurrent As Object, ByVal QtyReleasedCurrentCommited As Object, ByVal QtyReleased As Object, ByVal OrderDate As Object,
                        ByVal OrderedFromSupplier As Object, ByVal ItemType As Object, ByVal IsWaiting As Object, ByVal HasDocumentAlready As Object)
             Me.ID = CInt(ID) : Me.IDOrder = CInt(IDOrder) : Me.IDProdukt = CInt(IDProdukt)
-            Me.QtyOrdered = Val(QtyOrdered & "") : Me.QtyRemain = Val(QtyRemain & "") : Me.QtyAvailable = Val(QtyAvailable & "")
-            Me.QtyAvailableDirect = Val(QtyAvailableDirect & "") : Me.QtyCancelled = Val(QtyCancelled & "") : Me.QtyDelivered = Val(QtyDelivered & "")
+            Me.QtyOrdered = Database.cSysnum(QtyOrdered & "") : Me.QtyRemain = Database.cSysnum(QtyRemain & "") : Me.QtyAvailable = Database.cSysnum(QtyAvailable & "")
+            Me.QtyAvailableDirect = Database.cSysnum(QtyAvailableDirect & "") : Me.QtyCancelled = Database.cSysnum(QtyCancelled & "") : Me.QtyDelivered = Database.cSysnum(QtyDelivered & "")
             Me.OrderNumber = OrderNumber : Me.OrderDesc = OrderDesc : Me.AvailState = CInt(Val(AvailState & "")) : Me.ReleaseState = ReleaseState
-            Me.IDOdeslaniZpusob = IDOdeslaniZpusob : Me.PriceRemain = Val(PriceRemain & "")
-            Me.QtyReleasedCurrent = Val(QtyReleasedCurrent & "") : Me.QtyReleasedCurrentCommited = Val(QtyReleasedCurrentCommited & "") : Me.QtyReleased = Val(QtyReleased & "")
+            Me.IDOdeslaniZpusob = IDOdeslaniZpusob : Me.PriceRemain = Database.cSysnum(PriceRemain & "")
+            Me.QtyReleasedCurrent = Database.cSysnum(QtyReleasedCurrent & "") : Me.QtyReleasedCurrentCommited = Database.cSysnum(QtyReleasedCurrentCommited & "") : Me.QtyReleased = Database.cSysnum(QtyReleased & "")
             If IsDate(OrderDate) Then Me.OrderDate = CDate(OrderDate)
             Me.OrderedFromSupplier = Val(OrderedFromSupplier & "") <> 0
             Me.ItemType = CType(CInt(Val(ItemType & "")), Doklady.Vydane.Enums.TypPolozky)

@@ -97,14 +97,14 @@ Public Class AutoFinisher
         Next
         Dim Texty() As String = {"", "Připraveno", "Částečně", "Po záměně", "Čeká", "Nedostupné"}
         For Each rw As DataRow In Polozky.Rows
-            Dim Zbyva As Double = Val(rw("MnozstviZbyvaDodat") & "")
+            Dim Zbyva As Double = Database.cSysnum(rw("MnozstviZbyvaDodat") & "")
             Dim Ihned As Double = 0
             If Val(rw("IDTypPolozky") & "") <> Global.Core.Shared.Doklady.Enums.TypPolozky.Zbozi Then
                 Ihned = Zbyva
             ElseIf Pripraveno.ContainsKey(CInt(rw("ID_Polozka"))) Then
                 Ihned = Math.Min(Pripraveno(CInt(rw("ID_Polozka"))), Zbyva)
             End If
-            Dim Celkem As Double = Math.Min(Zbyva, Ihned + Math.Max(0, Val(rw("Mnozstvi_Skladem_Skupina") & "")))
+            Dim Celkem As Double = Math.Min(Zbyva, Ihned + Math.Max(0, Database.cSysnum(rw("Mnozstvi_Skladem_Skupina") & "")))
             rw("AvailQty") = If(Ihned > 0, CObj(Ihned), DBNull.Value)
             rw("AvailQtyTotal") = Celkem
             Dim Stav As Integer

@@ -196,7 +196,7 @@ Public Class Partner
     End Function
 
     Friend Shared Function Desetinne(ByVal ID As Integer, ByVal Sloupec As String) As Double
-        Return Val(Hodnota(ID, Sloupec) & "")
+        Return Database.cSysnum(Hodnota(ID, Sloupec) & "")
     End Function
 
     Friend Shared Function Text(ByVal ID As Integer, ByVal Sloupec As String) As String

@@ -16,7 +16,7 @@ Public Class Pokladna
             Cmd.Parameters.AddWithValue("@Od", OD.Date)
             Cmd.Parameters.AddWithValue("@Do", DO_.Date.AddDays(1))
             Cmd.Parameters.AddWithValue("@ID", ID)
-            Return Val(Cmd.ExecuteScalar & "")
+            Return NETCore.Database.cSysnum(Cmd.ExecuteScalar & "")
         Finally
             NETCore.Database.Close(Cmd)
         End Try

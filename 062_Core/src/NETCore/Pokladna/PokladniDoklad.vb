@@ -39,7 +39,7 @@ Public MustInherit Class PokladniDoklad
     End Function
 
     Public Shared Function Castka(ByVal ID As Integer) As Double
-        Return Val(Hodnota("Castka", ID) & "")
+        Return Database.cSysnum(Hodnota("Castka", ID) & "")
     End Function
 
     ''' <summary>

@@ -41,7 +41,7 @@ Public Class Minicross
                 r.Znacka = rd("Znacka") & ""
                 r.Prefix = rd("Prefix") & ""
                 r.IDSkupina = If(r.IDProdukt > 0, r.IDProdukt, -1)
-                If Val(rd("UnitPerPackage") & "") > 0 Then r.UnitPerPackage = Val(rd("UnitPerPackage") & "")
+                If Database.cSysnum(rd("UnitPerPackage") & "") > 0 Then r.UnitPerPackage = Database.cSysnum(rd("UnitPerPackage") & "")
             End If
         Finally
             Database.Close(rd, cm)

@@ -11,7 +11,7 @@ Public Class PriceLevel
     End Function
 
     Public Shared Function DiscountPercent(ByVal ID As Integer) As Double
-        Return Val(Hodnota("SELECT SlevaProcenta FROM GLOBAL_CenoveHladiny WHERE ID=@ID", ID) & "")
+        Return Database.cSysnum(Hodnota("SELECT SlevaProcenta FROM GLOBAL_CenoveHladiny WHERE ID=@ID", ID) & "")
     End Function
 
     ''' <summary>Referencni cenova hladina (Referencni=1); -1, kdyz zadna.</summary>

@@ -62,8 +62,8 @@ Partial Public Class Produkt
                 While rd.Read
                     Dim p As New FullListProduct With {.IDProdukt = CInt(rd(0)), .IDSkupina = CInt(S), .Archived = Val(rd(1) & "") <> 0,
                         .ZkratkaDodavateleSystem = rd(2) & "",
-                        .StavSkladu = New Warehouse.SkladoveKarty.Karta.Zustatek With {.MJSkladem = Val(rd(3) & ""), .MJDispozice = Val(rd(3) & "")},
-                        .StavSkladuOtherStocks = New Warehouse.SkladoveKarty.Karta.Zustatek With {.MJSkladem = Val(rd(4) & ""), .MJDispozice = Val(rd(4) & "")},
+                        .StavSkladu = New Warehouse.SkladoveKarty.Karta.Zustatek With {.MJSkladem = Database.cSysnum(rd(3) & ""), .MJDispozice = Database.cSysnum(rd(3) & "")},
+                        .StavSkladuOtherStocks = New Warehouse.SkladoveKarty.Karta.Zustatek With {.MJSkladem = Database.cSysnum(rd(4) & ""), .MJDispozice = Database.cSysnum(rd(4) & "")},
                         .IDDodavatel = CInt(rd(5)), .OnlineWSType = CType(CInt(rd(6)), Partneri.Dodavatel.OnLine.Suppliers), .OnlineWS = CInt(rd(6)) > 0}
                     l.Add(p)
                     IDs.Add(p.IDProdukt)

@@ -8,7 +8,7 @@ Partial Public Class Skupina
     ''' </summary>
     Public Shared Property MinimumOrderSize(ByVal IDSkupina As Integer) As Double
         Get
-            Dim v As Double = Val(Hodnota("isnull(MinOrderMJ,0)", IDSkupina) & "")
+            Dim v As Double = Database.cSysnum(Hodnota("isnull(MinOrderMJ,0)", IDSkupina) & "")
             If v <= 0 Then Return 1
             Return v
         End Get

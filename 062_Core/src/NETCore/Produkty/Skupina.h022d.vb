@@ -78,7 +78,7 @@ Partial Public Class Skupina
 
     Public Shared Property BonusovySystem_BodovaHodnotaFaktura(ByVal IDSkupina As Integer) As Double
         Get
-            Return Val(Hodnota("BonusSystem_HodnotaFaktura", IDSkupina) & "")
+            Return Database.cSysnum(Hodnota("BonusSystem_HodnotaFaktura", IDSkupina) & "")
         End Get
         Set(ByVal value As Double)
             Zapsat("BonusSystem_HodnotaFaktura", IDSkupina, value)
@@ -87,7 +87,7 @@ Partial Public Class Skupina
 
     Public Shared Property BonusovySystem_BodovaHodnotaDobropis(ByVal IDSkupina As Integer) As Double
         Get
-            Return Val(Hodnota("BonusSystem_HodnotaDobropis", IDSkupina) & "")
+            Return Database.cSysnum(Hodnota("BonusSystem_HodnotaDobropis", IDSkupina) & "")
         End Get
         Set(ByVal value As Double)
             Zapsat("BonusSystem_HodnotaDobropis", IDSkupina, value)

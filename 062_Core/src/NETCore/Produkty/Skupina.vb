@@ -161,7 +161,7 @@ Public Class Skupina
     ''' <summary>Bodova hodnota nakupu skupiny v bonusovem programu (SKLAD_Produkty.BonusovySystem_BodovaHodnotaNakup); bez ni 0.</summary>
     Public Shared Property BonusovySystem_BodovaHodnotaNakup(ByVal IDSkupina As Integer) As Double
         Get
-            Return Val(Hodnota("BonusovySystem_BodovaHodnotaNakup", IDSkupina) & "")
+            Return Database.cSysnum(Hodnota("BonusovySystem_BodovaHodnotaNakup", IDSkupina) & "")
         End Get
         Set(ByVal value As Double)
             Zapsat("BonusovySystem_BodovaHodnotaNakup", IDSkupina, value)

@@ -453,7 +453,7 @@ Public Class User
                 r.HideSupplier = Val(rd("HideSupplier") & "") <> 0
                 r.HideBuyPrice = Val(rd("HideBuyPrice") & "") <> 0
                 If Val(rd("PriceViewType") & "") > 0 Then r.ViewType = CType(CInt(Val(rd("PriceViewType") & "")), RolePriceOption)
-                r.PercentAdd = Val(rd("PriceViewPercentAdd") & "")
+                r.PercentAdd = Database.cSysnum(rd("PriceViewPercentAdd") & "")
             End If
         Finally
             Database.Close(rd, cm)

@@ -14,7 +14,7 @@ Public Class UI
         Try
             rd = cm.ExecuteReader
             While rd.Read
-                Cbo.Items.Add(CInt(rd("ID")), Val(rd("Hodnota") & "") & " %")
+                Cbo.Items.Add(CInt(rd("ID")), Database.cSysnum(rd("Hodnota") & "") & " %")
             End While
         Finally
             Database.Close(rd, cm)
@@ -43,7 +43,7 @@ Public Class UI
     End Property
 
     Private Shared Function Sazba(ByVal Typ As Integer) As Double
-        Return Val(Core.NETCore.Database.Scalar("SELECT TOP 1 Hodnota FROM GLOBAL_DPH_Sazby WHERE IDKey=@Typ ORDER BY ID DESC", "@Typ", Typ) & "")
+        Return NETCore.Database.cSysnum(Core.NETCore.Database.Scalar("SELECT TOP 1 Hodnota FROM GLOBAL_DPH_Sazby WHERE IDKey=@Typ ORDER BY ID DESC", "@Typ", Typ) & "")
     End Function
 
     ''' <summary>Sazby DPH (hodnota i text procento sazby), vybrana sazba Sazba.</summary>

@@ -143,7 +143,7 @@ Partial Public Class Doklad
             cm.Parameters.AddWithValue("@Partner", IDPartner)
             cm.Parameters.AddWithValue("@ID", ID)
             cm.Parameters.AddWithValue("@Typ", CInt(Enums.Typy.Vydane))
-            Pohledavky = Val(cm.ExecuteScalar & "")
+            Pohledavky = Database.cSysnum(cm.ExecuteScalar & "")
         Finally
             Database.Close(cm)
         End Try

@@ -42,12 +42,12 @@ Partial Public Class Objednavka
 
     ''' <summary>Castka objednavky bez DPH v zakladni mene: soucet polozek po sleve.</summary>
     Public Shared Function Castka(ByVal ID As Integer) As Double
-        Return Val(Precist(ID, "(SELECT sum(isnull(Cena_Celkem_PoSleve,0)) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=OBJEDNAVKY.ID)") & "")
+        Return Database.cSysnum(Precist(ID, "(SELECT sum(isnull(Cena_Celkem_PoSleve,0)) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=OBJEDNAVKY.ID)") & "")
     End Function
 
     ''' <summary>Castka objednavky bez DPH v cizi mene: soucet polozek po sleve.</summary>
     Public Shared Function CastkaCizi(ByVal ID As Integer) As Double
-        Return Val(Precist(ID, "(SELECT sum(isnull(Cena_Celkem_PoSleve_Cizi,0)) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=OBJEDNAVKY.ID)") & "")
+        Return Database.cSysnum(Precist(ID, "(SELECT sum(isnull(Cena_Celkem_PoSleve_Cizi,0)) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=OBJEDNAVKY.ID)") & "")
     End Function
 
     ''' <summary>Marze objednavky (prodej proti posledni nakupni cene skladove karty polozky).</summary>
@@ -59,8 +59,8 @@ Partial Public Class Objednavka
             cm.Parameters.AddWithValue("@ID", ID)
             dr = cm.ExecuteReader
             If dr.Read Then
-                P.Prodej = Val(dr(0) & "")
-                P.Nakup = Val(dr(1) & "")
+                P.Prodej = Database.cSysnum(dr(0) & "")
+                P.Nakup = Database.cSysnum(dr(1) & "")
             End If
         Finally
             Database.Close(dr, cm)
@@ -77,8 +77,8 @@ Partial Public Class Objednavka
             dr = cm.ExecuteReader
             Dim Celkem As Double = 0, Hotovo As Double = 0
             If dr.Read Then
-                Celkem = Val(dr(0) & "")
-                Hotovo = Val(dr(1) & "")
+                Celkem = Database.cSysnum(dr(0) & "")
+                Hotovo = Database.cSysnum(dr(1) & "")
             End If
             If Hotovo <= 0 Then Return InterfaceDefinition.WSExchange.WSExchangeOrders.OrderInfo.OrderState.Editable
             If Hotovo < Celkem Then Return InterfaceDefinition.WSExchange.WSExchangeOrders.OrderInfo.OrderState.PartialFinished

@@ -16,7 +16,7 @@ Partial Public Class Objednavka
 
     ''' <summary>Kurz meny objednavky (OBJEDNAVKY.Kurz); nenastaveny je 1.</summary>
     Public Shared Function Kurz(ByVal ID As Integer) As Double
-        Dim v As Double = Val(Precist(ID, "Kurz") & "")
+        Dim v As Double = Database.cSysnum(Precist(ID, "Kurz") & "")
         Return If(v = 0, 1, v)
     End Function
 

@@ -46,7 +46,7 @@ Partial Public Class Objednavka
     ''' nesmaze (vraci False).
     ''' </summary>
     Public Shared Function Delete(ByVal ID As Integer, ByVal Vynutit As Boolean) As Boolean
-        If Not Vynutit AndAlso Val(Precist(ID, "(SELECT sum(isnull(Mnozstvi_Dodano,0)) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=OBJEDNAVKY.ID)") & "") > 0 Then Return False
+        If Not Vynutit AndAlso Database.cSysnum(Precist(ID, "(SELECT sum(isnull(Mnozstvi_Dodano,0)) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=OBJEDNAVKY.ID)") & "") > 0 Then Return False
         Provest("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", ID, Nothing)
         Provest("DELETE FROM OBJEDNAVKY WHERE ID=@ID", ID, Nothing)
         Return True

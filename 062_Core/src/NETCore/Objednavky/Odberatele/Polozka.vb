@@ -37,7 +37,7 @@ Public Class Polozka
     End Property
 
     Private Shared Function Mnozstvi(ByVal ID As Integer, ByVal Sloupec As String, ByVal Tabulka As String) As Double
-        Return Val(Database.Scalar("SELECT isnull(" & Sloupec & ",0) FROM " & Tabulka & " WHERE ID=@ID", "@ID", ID) & "")
+        Return Database.cSysnum(Database.Scalar("SELECT isnull(" & Sloupec & ",0) FROM " & Tabulka & " WHERE ID=@ID", "@ID", ID) & "")
     End Function
 
     ''' <summary>Pricte Mnozstvi k dodanemu mnozstvi polozky (OBJEDNAVKY_Polozky.Mnozstvi_Dodano).</summary>

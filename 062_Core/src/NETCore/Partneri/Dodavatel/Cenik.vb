@@ -50,7 +50,7 @@ Public Class Cenik
         Try
             cm.Parameters.AddWithValue("@D", IDDodavatel)
             cm.Parameters.AddWithValue("@G", IDSkupina)
-            Return Val(cm.ExecuteScalar() & "")
+            Return Database.cSysnum(cm.ExecuteScalar() & "")
         Finally
             Database.Close(cm)
         End Try

@@ -25,7 +25,7 @@ Public Class Karta
     End Property
 
     Private Shared Function Stav(ByVal IDKarta As Integer, ByVal Sloupec As String) As Double
-        Return Val(Database.Scalar("SELECT " & Sloupec & " FROM SKLAD_Karty WHERE ID=@ID", "@ID", IDKarta) & "")
+        Return Database.cSysnum(Database.Scalar("SELECT " & Sloupec & " FROM SKLAD_Karty WHERE ID=@ID", "@ID", IDKarta) & "")
     End Function
 
     Private Shared Sub Nastavit(ByVal IDKarta As Integer, ByVal Sloupec As String, ByVal Value As Double)
