@@ -55,13 +55,14 @@ INSERT INTO DOCHAZKA_Terminal_Akce (Nazev) VALUES (N'Příchod'), (N'Odchod')
 GO
 
 -- One attendance event (Datum, ID_Akce) with its counter-event (DatumProtiAkce, ID_ProtiAkce).
+-- A new row (Database.NewID before 060's FrmDochazkaAkceEdit, which reads both dates) starts now.
 CREATE TABLE PERSONALISTIKA_VykazPrace_Detaily (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Uzivatel int NULL,
     ID_Smena int NULL,
-    Datum datetime NULL,
+    Datum datetime NULL DEFAULT getdate(),
     ID_Akce int NULL,
-    DatumProtiAkce datetime NULL,
+    DatumProtiAkce datetime NULL DEFAULT getdate(),
     ID_ProtiAkce int NULL
 )
 GO

@@ -15,6 +15,7 @@ Public Class FrmDochazkaAkceEdit
 
 #Region "Nacteni, ulozeni, beh"
     Private Sub Nacist()
+        NacistSeznamy()
         Dim oRs As New ADODB.Recordset
         oRs.Open("SELECT * from PERSONALISTIKA_VykazPrace_Detaily WHERE ID=" & iID,
                  CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
@@ -33,14 +34,51 @@ Public Class FrmDochazkaAkceEdit
 
             ProtiAkce_Hodiny.Value = DatumKonecAkce.Hour
             Protiakce_Minuty.Value = DatumKonecAkce.Minute
+
+            cboUzivatel.Value = oRs.Fields("ID_Uzivatel").Value
+            cboSmena.Value = oRs.Fields("ID_Smena").Value
+            cboAkcePocatek.Value = oRs.Fields("ID_Akce").Value
+            UltraCombo1.Value = oRs.Fields("ID_ProtiAkce").Value
         End If
         oRs.Close()
         oRs = Nothing
     End Sub
 
+    ''' <summary>Seznamy formuláře: uživatelé, střediska, pracovní směny a akce terminálu (začátek i konec akce).</summary>
+    Private Sub NacistSeznamy()
+        NaplnitSeznam(cboUzivatel, "SELECT ID, Uzivatel FROM v_UZIVATELE_Jmeno ORDER BY Uzivatel")
+        NaplnitSeznam(cboStredisko, "SELECT ID, Nazev FROM PROVOZOVNY_CIS_Strediska ORDER BY Nazev")
+        NaplnitSeznam(cboSmena, "SELECT ID, Nazev FROM DOCHAZKA_CIS_PracovniSmeny ORDER BY Nazev")
+        NaplnitSeznam(cboAkcePocatek, "SELECT ID, Nazev FROM DOCHAZKA_Terminal_Akce ORDER BY ID")
+        NaplnitSeznam(UltraCombo1, "SELECT ID, Nazev FROM DOCHAZKA_Terminal_Akce ORDER BY ID")
+    End Sub
+
+    ''' <summary>Hodnotou položky je ID, zobrazuje se druhý sloupec dotazu.</summary>
+    Private Sub NaplnitSeznam(ByVal Cbo As Infragistics.Win.UltraWinGrid.UltraCombo, ByVal SQL As String)
+        Dim sqlDA As New System.Data.SqlClient.SqlDataAdapter(SQL, NETCore.Database.Connection)
+        Dim Tbl As New System.Data.DataTable
+        sqlDA.Fill(Tbl)
+        NETCore.Database.Close(sqlDA)
+        Cbo.DataSource = Tbl
+        Cbo.ValueMember = "ID"
+        Cbo.DisplayMember = Tbl.Columns(1).ColumnName
+    End Sub
+
     Private Sub Ulozit()
         ' provádíme jen při pozitivním návratu (kvůli předcházení ztrátě dat)
-
+        ' Den z kalendáře, čas z editorů hodin a minut (14 a "05" je 14:05).
+        Dim DatumZacatekAkce As System.DateTime = CDate(dtmAkce.Value).Date.AddHours(CInt(Akce_Hodiny.Value)).AddMinutes(CInt(Akce_Minuty.Value))
+        Dim DatumKonecAkce As System.DateTime = CDate(dtmProtiAkce.Value).Date.AddHours(CInt(ProtiAkce_Hodiny.Value)).AddMinutes(CInt(Protiakce_Minuty.Value))
+        Dim sqlC As New System.Data.SqlClient.SqlCommand("UPDATE PERSONALISTIKA_VykazPrace_Detaily SET ID_Uzivatel=@ID_Uzivatel, ID_Smena=@ID_Smena, Datum=@Datum, ID_Akce=@ID_Akce, DatumProtiAkce=@DatumProtiAkce, ID_ProtiAkce=@ID_ProtiAkce WHERE ID=@ID", NETCore.Database.Connection)
+        sqlC.Parameters.AddWithValue("@ID_Uzivatel", If(cboUzivatel.Value, DBNull.Value))
+        sqlC.Parameters.AddWithValue("@ID_Smena", If(cboSmena.Value, DBNull.Value))
+        sqlC.Parameters.AddWithValue("@Datum", DatumZacatekAkce)
+        sqlC.Parameters.AddWithValue("@ID_Akce", If(cboAkcePocatek.Value, DBNull.Value))
+        sqlC.Parameters.AddWithValue("@DatumProtiAkce", DatumKonecAkce)
+        sqlC.Parameters.AddWithValue("@ID_ProtiAkce", If(UltraCombo1.Value, DBNull.Value))
+        sqlC.Parameters.AddWithValue("@ID", iID)
+        sqlC.ExecuteNonQuery()
+        NETCore.Database.Close(sqlC)
     End Sub
 #End Region
 

@@ -2164,6 +2164,15 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
+        ''' <summary>The selected row's ValueMember value, Nothing with no row selected; a value that no row holds (or a null) selects none.</summary>
+        Public Property Value As Object
+            Get
+                Return If(SelectedIndex < 0, Nothing, SelectedValue)
+            End Get
+            Set(value As Object)
+                If value Is Nothing OrElse IsDBNull(value) Then SelectedIndex = -1 Else SelectedValue = value
+            End Set
+        End Property
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing Then _list.Dispose()
             MyBase.Dispose(disposing)

@@ -138,6 +138,9 @@ Public Class Session
             ' session to another.
             Pg = New NpgsqlConnection(PgBase & ";Database=" & database.ToLowerInvariant() & ";Application Name=sqlserver-stand-in:" & user & ";Enlist=false;Pooling=false")
             Pg.Open()
+            ' A UNION's duplicates go by sorting, as SQL Server typically removes them, so that its rows
+            ' come in order (060's month calendar: one SELECT a day); PostgreSQL would hash them.
+            Using c As New NpgsqlCommand("set enable_hashagg = off", Pg) : c.ExecuteNonQuery() : End Using
             Names = NameCatalog.ForDatabase(database.ToLowerInvariant(), Pg)
         Catch ex As Exception
             Out.Error(4060, 11, "Cannot open database """ & database & """ requested by the login. The login failed. (" & ex.Message & ")", Wide)
