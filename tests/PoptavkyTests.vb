@@ -23,10 +23,8 @@ Public Class PoptavkyTests
         Core.NETCore.UserInterface.MainForm.SetNew(MainWindow)
         Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
         For Each Nazev In {"Test 040 Alfa", "Test 040 Beta"}
-            ' The partner is its own recipient, as the customers' card saves the recipient.
-            Dim ID = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, Ulice, Mesto, PSC, ICO) VALUES (N'" & Nazev & "', 0, N'Hlavní 1', N'Brno', N'60200', N'04004004'); SELECT SCOPE_IDENTITY()"))
-            Value("UPDATE SYSTEM_Kontakty SET ID_PrijemceZbozi=@ID WHERE ID=@ID", ID)
-            Partneri.Add(ID)
+            ' No goods recipient of its own: the partner itself receives.
+            Partneri.Add(CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, Ulice, Mesto, PSC, ICO) VALUES (N'" & Nazev & "', 0, N'Hlavní 1', N'Brno', N'60200', N'04004004'); SELECT SCOPE_IDENTITY()")))
         Next
     End Sub
 
@@ -127,6 +125,29 @@ Public Class PoptavkyTests
         ' The customer's address is copied into the enquiry, under a number of its own.
         Assert.Equal("Brno", CStr(Value("SELECT Adresa_ODB_Mesto FROM POPTAVKY WHERE ID_Typ=2 AND ID_Kontakt=@ID", Partneri(0))))
         Assert.Equal(2, CInt(Value("SELECT COUNT(DISTINCT Cislo) FROM POPTAVKY WHERE ID_Typ=2 AND ID_Kontakt IN (" & String.Join(",", Partneri) & ")")))
+    End Sub
+
+    ''' <summary>
+    ''' POPTAVKY_ODBERATEL: a customer's enquiry saved with OK, then opened with Edit and saved again
+    ''' unchanged, keeps its customer: the card loads the customer by ID with the recipient it has when
+    ''' picked (the customer itself, having no goods recipient of its own).
+    ''' </summary>
+    <Fact>
+    Public Sub PoptavkaOdberateleUlozenaZnovuDrziZakaznika()
+        Dim F As New IxleZa.Poptavky.Odberatele.FrmPoptavky
+        F.Show()
+        Dim Seznam = Find(Of IxleZa.Poptavky.Odberatele.Poptavky)(F, "Poptavky1")
+        OnDialog("IxleZa.Poptavky.Odberatele.Poptavka", Sub(Karta)
+                                                             Find(Of Ixleza.Partneri.ctlPartner)(Karta, "AX_Zakaznik1").IDKontakt = Partneri(0)
+                                                             Find(Of Button)(Karta, "BtnOK").PerformClick()
+                                                         End Sub, Sub() ClickTool(Seznam, "Add"))
+        Dim ID = CInt(Value("SELECT max(ID) FROM POPTAVKY WHERE ID_Typ=2 AND ID_Kontakt=@ID", Partneri(0)))
+        Dim Grid = Find(Of UltraGrid)(Seznam, "Grd")
+        Grid.Selected.Rows.Clear()
+        Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID).Selected = True
+        OnDialog("IxleZa.Poptavky.Odberatele.Poptavka", Sub(Karta) Find(Of Button)(Karta, "BtnOK").PerformClick(), Sub() ClickTool(Seznam, "Edit"))
+        Assert.Equal(Partneri(0), CInt(Value("SELECT ID_Kontakt FROM POPTAVKY WHERE ID=@ID", ID)))
+        Assert.Contains("Test 040 Alfa", Nazvy(Grid))
     End Sub
 
     <Fact>

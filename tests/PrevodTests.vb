@@ -210,6 +210,8 @@ Public Class PrevodTests
             Assert.Equal(5.0, Skladem(SkladZdroj, ProduktB))
             Assert.Equal(4.0, Skladem(SkladCil, ProduktA))
             Assert.Equal(3.0, Skladem(SkladCil, ProduktB))
+            ' The target card received A at its price.
+            Assert.Equal(50.0, CDbl(Value("SELECT Cena_Skladova FROM SKLAD_Karty WHERE ID_Sklad=@p0 AND ID_Produkt=@p1", SkladCil, ProduktA)))
 
             Click(L, "Aktualizovat")
             Dim Row = RowOf(Find(Of UltraGrid)(L, "Grd"), "SkladZdroj", "T32A-Sklad Zdroj")
@@ -300,6 +302,34 @@ Public Class PrevodTests
             Assert.Equal(7.0, Skladem(SkladZdroj, ProduktA))
             Assert.False(Find(Of Button)(F, "btnKorekce").Enabled)
             F.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A product received into the source warehouse on Core's receipt (as 009's quick receipt books it),
+    ''' 3 at 95 and 2 at 100: a transfer line of it is prefilled with the card's average stock price, 97.
+    ''' </summary>
+    <Fact>
+    Public Sub PREVODY_ZBOZI_ALineIsPrefilledWithTheCardsAveragePrice()
+        Dim KartaC As Integer
+        Dim ProduktC = Produkt("P032-C", "Ložisko 6204", 0, 0, KartaC)
+        Dim Prijemka = Core.NETCore.Warehouse.Prijemka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, 1, -1, Core.NETCore.Warehouse.Enums.DruhPrijmu.BeznyPrijem, Date.Today)
+        Core.NETCore.Warehouse.Prijemka.CreateItem(Prijemka, ProduktC, KartaC, 3, 3, "", 95, 95, 0)
+        Core.NETCore.Warehouse.Prijemka.CreateItem(Prijemka, ProduktC, KartaC, 3, 2, "", 100, 100, 0)
+        Using L As New IxleZa.Prevod.frmList_Prevody
+            L.Show()
+            Application.DoEvents()
+            Dim Polozky As IxleZa.Prevod.Synaptic_Prevod_Polozky = Nothing
+            NovyPrevod(L, Polozky)
+            Dim Cena As Double = -1
+            Driving(Sub() Click(Polozky, "Nový"), Sub(f)
+                                                      Dim Zdroj = Find(Of Core.NETCore.Produkty.ActiveXControls.Polozka_Produkt)(f, "Polozka_Produkt1")
+                                                      Zdroj.txt_KodZbozi.Text = "P032-C"
+                                                      Raise(Zdroj.txt_KodZbozi, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                                                      Cena = CDbl(Find(Of Ixleza.Controls.INumericEditor)(f, "nm_Cena_MJ_Cizi").Value)
+                                                      Find(Of Button)(f, "BtnStorno").PerformClick()
+                                                  End Sub)
+            Assert.Equal(97.0, Cena)
         End Using
     End Sub
 

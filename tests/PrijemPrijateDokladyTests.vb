@@ -34,6 +34,8 @@ Public Class PrijemPrijateDokladyTests
         Next
         Value("DELETE FROM DOKLADY_Prejimka WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID)", IDDodavatel)
         Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID) OR ID_DodaciList IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID)", IDDodavatel)
+        Value("DELETE FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", IDDodavatel)
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt IN (SELECT ID FROM SKLAD_Produkty WHERE ID_Dodavatel=@ID)", IDDodavatel)
         Value("DELETE FROM SKLAD_Produkty WHERE ID_Dodavatel=@ID OR ID=" & IDSkupina, IDDodavatel)
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", IDDodavatel)
         Value("DELETE FROM SYSTEM_KONTAKTY WHERE ID=@ID", IDDodavatel)
@@ -157,6 +159,38 @@ Public Class PrijemPrijateDokladyTests
         Assert.NotNull(Protokol.DataSource)
         Assert.Equal(5.0, CDbl(Value("SELECT Mnozstvi_Prijem FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID)))
         Assert.Equal(450.0, CDbl(Value("SELECT Cena_Celkem_PoSleve FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID)))
+    End Sub
+
+    ''' <summary>
+    ''' A received invoice of 3 x 95 and 2 x 100 of a product, taken into stock by its editor's level-5
+    ''' signature (Příjem na sklad): the receipt's items, as the receipt window shows them
+    ''' (AX_Prijemka_Polozky), are the invoice's two lines, 5 pieces worth 485, and the card holds 5.
+    ''' </summary>
+    <Fact>
+    Public Sub PRIJEMKY_AReceivedInvoiceTakenIntoStockGivesOneReceiptLinePerLine()
+        IDSkupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'LOZ-6204') SELECT SCOPE_IDENTITY()"))
+        Dim IDProdukt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, ID_Dodavatel) VALUES (2, " & IDSkupina & ", N'LOZ-6204', @ID) SELECT SCOPE_IDENTITY()", IDDodavatel))
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, IDDodavatel, IDDodavatel, 1, "FP-2026-1216", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        ' The goods lines as the item dialog (Polozka_Zbozi) saves them, to be taken into stock.
+        For Each Hodnoty In {"3, 95, 285", "2, 100, 200"}
+            Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_Skupina, PrijmoutNaSklad, Mnozstvi_Prijem, Cena_MJ_Nakupni, Cena_Celkem_PoSleve) VALUES (@ID, 1, " & IDProdukt & ", " & IDSkupina & ", 1, " & Hodnoty & ")", ID)
+        Next
+        Dialogy(Sub() Core.NETCore.Doklady.Prijate.Doklad.GetNew.Open(ID),
+                Sub(Editor)
+                    Dim Podpisy = Find(Of Core.ctlLevelLock2)(Editor, "CtlLevelLock21")
+                    Klik(Podpisy.Controls(0).Controls.OfType(Of Button).Single(Function(b) CInt(b.Tag) = 5))
+                    Klik(Find(Of Control)(Editor, "BtnStorno"))
+                End Sub)
+        Using F As New Form, Polozky As New AX_Prijemka_Polozky With {.Dock = DockStyle.Fill}
+            F.Controls.Add(Polozky)
+            F.Show()
+            Polozky.Nacist(CInt(Value("SELECT max(ID_Prijemka) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID)), IDDodavatel)
+            Dim Radky = Find(Of UltraGrid)(Polozky, "Grd").Rows.Cast(Of UltraGridRow).ToList
+            Assert.Equal(2, Radky.Count)
+            Assert.Equal(5.0, Radky.Sum(Function(r) CDbl(r.Cells("Mnozstvi").Value)))
+            Assert.Equal(485.0, Radky.Sum(Function(r) CDbl(r.Cells("Cena_Celkem_PoSleve").Value)))
+        End Using
+        Assert.Equal(5.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID_Sklad=1 AND ID_Produkt=@ID", IDProdukt)))
     End Sub
 
     ''' <summary>

@@ -216,6 +216,45 @@ Public Class ReklamaceTests
             Assert.Equal("Vráceno 027", CStr(Value("SELECT Poznamka FROM VRACENKY WHERE ID=@ID", ID)))
         End Using
     End Sub
+    ''' <summary>
+    ''' A return (VRACENKY) of the customer, who has no branch: its item's Add (Synaptic_Vracenky_Polozky)
+    ''' opens the item for the customer, whose "Vybrat" lists the goods sold to the customer; the item
+    ''' picked is stored with the customer and the sale's document.
+    ''' </summary>
+    <Fact>
+    Public Sub Vracenky_PolozkaZProdanehoZbozi()
+        Dim Faktura = Insert("DOKLADY", "INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, Cislo_Dokladu, Datum) VALUES (2, 1, " & Partner & ", N'F027-1', getdate())")
+        Dim Vydejka = Insert("DOKLADY_Prijemky", "INSERT INTO DOKLADY_Prijemky (ID_Typ, ID_Dodavatel, ID_Sklad, ID_Doklad, Cislo, Datum) VALUES (2, " & Partner & ", 1, " & Faktura & ", N'V027-1', getdate())")
+        Insert("DOKLADY_Polozky", "INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Doklad, ID_Typ, ID_Produkt, Mnozstvi_Vydej, Cena_MJ_PoSleve, Cena_Celkem_PoSleve) VALUES (" & Vydejka & ", " & Faktura & ", 1, " & Produkt & ", 2, 470, 940)")
+        Dim ID = CInt(Value("INSERT INTO VRACENKY (ID_Kontakt, Datum) VALUES (" & Partner & ", getdate()); SELECT SCOPE_IDENTITY()"))
+        Dim Prodano As Integer = -1
+        Dialogy(Sub()
+                    Using F As New Add_Vracenka(ID, False)
+                        F.ShowDialog()
+                    End Using
+                End Sub,
+                Sub(F)
+                    Dialogove.Nastroj(Find(Of Synaptic_Vracenky_Polozky)(F, "Synaptic_Vracenky_Polozky1"), "Add")
+                    Click(F, "BtnOK")
+                End Sub,
+                Sub(Polozka)
+                    Klik(Find(Of Control)(Polozka, "BtnVybrat"))
+                    Find(Of Control)(Polozka, "CboDuvodVraceni").Text = "Nevyhovuje"
+                    Find(Of RadioButton)(Polozka, "OptVina_Zakaznik").Checked = True
+                    Find(Of Ixleza.Controls.INumericEditor)(Polozka, "nm_Mnozstvi").Value = 1
+                    Klik(Find(Of Control)(Polozka, "BtnOk"))
+                End Sub,
+                Sub(Prehled)
+                    Dim Grd = Find(Of UltraGrid)(Prehled, "Grd")
+                    Prodano = Grd.Rows.Count
+                    Grd.Rows(0).Selected = True
+                    Klik(Find(Of Control)(Prehled, "btnOK"))
+                End Sub)
+        Assert.Equal(1, Prodano)
+        Assert.Equal(Partner, CInt(Value("SELECT ID_Kontakt FROM VRACENKY_Polozky WHERE ID_Vracenka=@ID", ID)))
+        Assert.Equal(Faktura, CInt(Value("SELECT ID_Doklad FROM VRACENKY_Polozky WHERE ID_Vracenka=@ID", ID)))
+    End Sub
+
     <Fact>
     Public Sub NastaveniUkolu_UlozitAZavrit()
         Made.Add("UPDATE REKLAMACE_Nastaveni_Ukoly SET IDU_Prijeti_LIMIT=NULL WHERE ID=-1")

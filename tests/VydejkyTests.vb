@@ -216,7 +216,8 @@ Public Class VydejkyTests
 
 #Region "Automatic invoicing"
     ''' <summary>
-    ''' SPRAVCE_FAKTURACE lists a dispatched, not yet invoiced delivery note under its customer; Start
+    ''' SPRAVCE_FAKTURACE lists a not yet invoiced delivery note, made as VYDEJKY makes it (dispatched today,
+    ''' the date left untouched), under its customer; Start
     ''' (answered Yes) makes one invoice of the customer's notes and moves their items onto it.
     ''' </summary>
     <Fact>
@@ -224,7 +225,7 @@ Public Class VydejkyTests
         Dim Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (N'T052B odběratel') SELECT SCOPE_IDENTITY()"))
         Dim ID = Vydejka(Karta("T052B-F1", 6), Karta("T052B-F2", 6), Odberatel)
         Doprava = CInt(Value("INSERT INTO DOPRAVA_CIS_SkupinyDoprav (NazevDopravy) VALUES (N'T052B doprava') SELECT SCOPE_IDENTITY()"))
-        Value("UPDATE DOKLADY_Prijemky SET Datum_Expedice=getdate(), ID_Doprava=" & Doprava & ", ID_FormaUhrady=1 WHERE ID=@ID", ID)
+        Value("UPDATE DOKLADY_Prijemky SET ID_Doprava=" & Doprava & ", ID_FormaUhrady=1 WHERE ID=@ID", ID)
         Dim Zpravy As New List(Of String)
         Using Frm As New IxleZa.Vydej.FrmFakturace_Automaticka
             Frm.Show()

@@ -346,7 +346,7 @@ Public Class Synaptic_Vracenky_Polozky
 
                 ' A new item ID is taken from NETCore.Database.NewID before the dialog opens, even
                 ' if the user cancels it.
-                Dim wForm As New Add_Polozka(NETCore.Database.NewID("VRACENKY_Polozky"), iIDVracenka, iIDPrijemce, iIDKontakt, True)
+                Dim wForm As New Add_Polozka(NETCore.Database.NewID("VRACENKY_Polozky"), iIDVracenka, iIDKontakt, iIDPrijemce, True)
 
                 If wForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     ' The list is reloaded before OnEdit is raised, so ItemsCount is the row count

@@ -216,14 +216,20 @@ Public Class Synaptic_Prevod_Polozky
                                 DokladPrevod, IDSklad, If(JeVydej, iIDDruhVydeje, iIDDruhPrijmu), iIDPrevod, Core.CurrentConnection.mdCurrent.User.ID).ExecuteScalar())
     End Function
 
-    ''' <summary>One document line, posted (PrijmutoNaSklad 1), and the card's stock: the issue takes Mnozstvi off, the receipt adds it.</summary>
+    ''' <summary>
+    ''' One document line, posted (PrijmutoNaSklad 1), and the card's stock: the issue takes Mnozstvi off, the receipt adds it
+    ''' at CenaMJ into the card's prices as Core's receipts do (Prijemka.CenyPoPrijmu).
+    ''' </summary>
     Private Sub Pohyb(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal IDDoklad As Integer, ByVal IDKarta As Integer, ByVal IDPodprodukt As Integer, ByVal Mnozstvi As Double, ByVal CenaMJ As Double, ByVal JeVydej As Boolean)
         Prikaz(cn, tr, "INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_Produkt, ID_SkladKarta, Mnozstvi_Vydej, Mnozstvi_Prijem, Cena_MJ_Nakupni, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, PrijmutoNaSklad) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p6, @p7, 1)",
                IDDoklad, CInt(Warehouse.enumDODLAD_POLOZKY_Types.NormalItem), IDPodprodukt, IDKarta, If(JeVydej, Mnozstvi, 0), If(JeVydej, 0, Mnozstvi), CenaMJ, CenaMJ * Mnozstvi).ExecuteNonQuery()
         If JeVydej Then
             Prikaz(cn, tr, "UPDATE SKLAD_Karty SET MJ_FIFO=isnull(MJ_FIFO,0)-@p0, MJ_Vydej=isnull(MJ_Vydej,0)+@p0 WHERE ID=@p1", Mnozstvi, IDKarta).ExecuteNonQuery()
         Else
-            Prikaz(cn, tr, "UPDATE SKLAD_Karty SET MJ_FIFO=isnull(MJ_FIFO,0)+@p0, MJ_Prijem=isnull(MJ_Prijem,0)+@p0 WHERE ID=@p1", Mnozstvi, IDKarta).ExecuteNonQuery()
+            Dim cm = Prikaz(cn, tr, "UPDATE SKLAD_Karty SET " & Warehouse.Prijemka.CenyPoPrijmu & ", MJ_FIFO=isnull(MJ_FIFO,0)+@p0, MJ_Prijem=isnull(MJ_Prijem,0)+@p0 WHERE ID=@p1", Mnozstvi, IDKarta)
+            cm.Parameters.AddWithValue("@Prijem", Mnozstvi)
+            cm.Parameters.AddWithValue("@Cena", CenaMJ)
+            cm.ExecuteNonQuery()
         End If
     End Sub
 

@@ -852,11 +852,14 @@ Public Class Partner
         End Get
     End Property
 
-    ''' <summary>Prijemce zbozi partnera (ID_PrijemceZbozi); -1, kdyz neni nastaven.</summary>
+    ''' <summary>
+    ''' Prijemce zbozi partnera (ID_PrijemceZbozi); kdyz neni nastaven, partner sam, jako ho vybere
+    ''' ctlPartner (046) po vyhledani ("sidlo firmy"); -1 bez partnera.
+    ''' </summary>
     Public Shared ReadOnly Property IDPrijemce(ByVal ID As Integer, ByVal ForDate As Date) As Integer
         Get
             Dim v As Integer = Cislo(ID, "ID_PrijemceZbozi")
-            Return If(v > 0, v, -1)
+            Return If(v > 0, v, If(ID > 0, ID, -1))
         End Get
     End Property
 

@@ -75,16 +75,32 @@ Public Class Prijemka
     End Function
 
     ''' <summary>
+    ''' Ceny karty po prijmu @Prijem za @Cena (FIFO_Cena a skladova cena Cena_Skladova): vazeny prumer
+    ''' toho, co na karte je (kladny stav MJ_FIFO), a prijmu; bez prijmu zustavaji. Cast SET prikazu
+    ''' UPDATE SKLAD_Karty pred zvysenim MJ_FIFO, jak ji pouziva i prijem prevodu (032).
+    ''' </summary>
+    Public Shared ReadOnly CenyPoPrijmu As String = String.Join(", ", {"FIFO_Cena", "Cena_Skladova"}.Select(Function(c) String.Format(
+        "{0} = CASE WHEN @Prijem > 0 AND isnull(MJ_FIFO,0) + @Prijem > 0 THEN (CASE WHEN isnull(MJ_FIFO,0) > 0 THEN MJ_FIFO ELSE 0 END * isnull({0},0) + @Prijem * @Cena) / (CASE WHEN isnull(MJ_FIFO,0) > 0 THEN MJ_FIFO ELSE 0 END + @Prijem) ELSE {0} END", c)))
+
+    ''' <summary>
+    ''' Prepocte ceny karty IDSkladKarta (FIFO_Cena, Cena_Skladova) pred prijmem Prijem za Cena, ktery
+    ''' na kartu zapise nekdo jiny (prijaty doklad: databaze pri PrijmutoNaSklad = 1).
+    ''' </summary>
+    Friend Shared Sub PrepocetCen(ByVal IDSkladKarta As Integer, ByVal Prijem As Double, ByVal Cena As Double)
+        Database.Execute("UPDATE SKLAD_Karty SET " & CenyPoPrijmu & " WHERE ID=@Karta", "@Prijem", Prijem, "@Cena", Cena, "@Karta", IDSkladKarta)
+    End Sub
+
+    ''' <summary>
     ''' Zapise polozku dokladu (prijem nebo vydej v MJ) a pohyb na skladove karte: stav MJ_FIFO se
     ''' zvysi o prijem a snizi o vydej (jen s NaKartu, polozka je pak zapsana: PrijmutoNaSklad = 1), prijem
-    ''' prepocte skladovou cenu karty (vazeny prumer).
+    ''' prepocte ceny karty (CenyPoPrijmu).
     ''' </summary>
     Friend Shared Function ZapsatPolozku(ByVal IDDoklad As Integer, ByVal IDProdukt As Integer, ByVal IDSkladKarta As Integer, ByVal IDMJ As Integer,
                                          ByVal Prijem As Double, ByVal Vydej As Double, ByVal Poznamka As String, ByVal Cena As Double, Optional ByVal NaKartu As Boolean = True) As Integer
         If IDDoklad < 1 OrElse (Prijem = 0 AndAlso Vydej = 0) Then Return -1
         Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_Produkt, ID_SkladKarta, ID_MJednotka, Mnozstvi_Prijem, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Poznamka, PrijmutoNaSklad) " &
                                  "VALUES (@Doklad, 1, @Produkt, @Karta, @MJ, @Prijem, @Vydej, @Cena, @Cena, @Celkem, @Poznamka, @NaKartu) SELECT SCOPE_IDENTITY() " &
-                                 "UPDATE SKLAD_Karty SET FIFO_Cena = CASE WHEN @Prijem > 0 AND isnull(MJ_FIFO,0) + @Prijem > 0 THEN (CASE WHEN isnull(MJ_FIFO,0) > 0 THEN MJ_FIFO ELSE 0 END * isnull(FIFO_Cena,0) + @Prijem * @Cena) / (CASE WHEN isnull(MJ_FIFO,0) > 0 THEN MJ_FIFO ELSE 0 END + @Prijem) ELSE FIFO_Cena END, " &
+                                 "UPDATE SKLAD_Karty SET " & CenyPoPrijmu & ", " &
                                  "MJ_FIFO = isnull(MJ_FIFO,0) + @Prijem - @Vydej WHERE ID=@Karta AND @NaKartu=1", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@Doklad", IDDoklad)

@@ -20,14 +20,15 @@ Public Class Vydejka
     End Class
 
     ''' <summary>
-    ''' Zalozi vydejku odberateli IDOdberatel (prijemce IDPrijemce) ze skladu IDSklad; vraci jeji ID
-    ''' (-1 pri chybe).
+    ''' Zalozi vydejku odberateli IDOdberatel (prijemce IDPrijemce) ze skladu IDSklad s dnesnim datem
+    ''' expedice (jako Core.Shared (038) Vydejka.Create); vraci jeji ID (-1 pri chybe).
     ''' </summary>
     Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDOdberatel As Integer, ByVal IDPrijemce As Integer, ByVal Druh As Enums.DruhVydeje,
                                   ByVal IDSklad As Integer, ByVal Prevod As Boolean, ByVal IDObjednavka As Integer, Optional ByVal Options As CreateOptions = Nothing) As Integer
         Dim ID As Integer = Prijemka.Zalozit(If(Prevod, Enums.DruhPohybu.PrevodZeSkladu, Enums.DruhPohybu.Vydej), Session, IDOdberatel, IDPrijemce, -1, Druh, IDSklad, IDObjednavka, Now)
         ' Vydejka, ktera jeste neni na zadnem dokladu, ma ID_Doklad -1 (jak ji hleda rucni fakturace vydejek).
         If ID > 0 Then IDDoklad(ID) = -1 : ZapsatMenuAUhradu(ID, IDOdberatel)
+        If ID > 0 Then Database.Execute("UPDATE DOKLADY_Prijemky SET Datum_Expedice=getdate() WHERE ID=@ID", "@ID", ID)
         Return ID
     End Function
 

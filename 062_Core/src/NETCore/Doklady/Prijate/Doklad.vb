@@ -68,7 +68,8 @@ Public Class Doklad
 
     ''' <summary>
     ''' Naskladni polozky prijateho dokladu, ktere jeste nejsou na prijemce: zalozi prijemku od
-    ''' dodavatele dokladu do skladu IDSklad a zapise na ni polozky (karty se zalozi).
+    ''' dodavatele dokladu do skladu IDSklad a polozky dokladu na ni zapise jako jeji polozky (prijemka,
+    ''' karta, ktera se zalozi, PrijmutoNaSklad = 1: stav karty pohne databaze; ceny karty Prijemka).
     ''' </summary>
     Public Shared Function NaskladnitDoklad(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Zobrazeni As Enums.TypZobrazeniPolozek, ByVal IDSklad As Integer, ByVal IDStredisko As Integer,
                                        ByVal Zpracovat As Boolean, ByVal PriChybe As EDI.EDIAutomaterErrBehavior, ByVal Tichy As Boolean, ByVal Zamknout As Boolean) As Boolean
@@ -96,8 +97,8 @@ Public Class Doklad
             Dim IDProdukt As Integer = CInt(Val(Radek("ID_Produkt") & ""))
             Dim IDKarta As Integer = Warehouse.SkladoveKarty.Karta.GetID(IDProdukt, IDSklad, True)
             Dim Cena As Double = Database.cSysnum(Radek("Cena_MJ_Nakupni") & "")
-            Warehouse.Prijemka.CreateItem(IDPrijemka, IDProdukt, IDKarta, -1, Database.cSysnum(Radek("Mnozstvi_Prijem") & ""), Radek("Poznamka") & "", Cena, Cena, 0)
-            cm = New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Prijemka=@Prijemka, ID_SkladKarta=@Karta WHERE ID=@ID", Database.Connection)
+            Warehouse.Prijemka.PrepocetCen(IDKarta, Database.cSysnum(Radek("Mnozstvi_Prijem") & ""), Cena)
+            cm = New SqlCommand("UPDATE DOKLADY_Polozky SET ID_Prijemka=@Prijemka, ID_SkladKarta=@Karta, PrijmutoNaSklad=1 WHERE ID=@ID", Database.Connection)
             Try
                 cm.Parameters.AddWithValue("@Prijemka", IDPrijemka)
                 cm.Parameters.AddWithValue("@Karta", IDKarta)
