@@ -13,7 +13,6 @@ CREATE TABLE GLOBAL_BankovniUcty (
     CisloUctu_Text nvarchar(20) NULL,
     CisloUctu_KodBanky nvarchar(10) NULL,
     CisloUctu_System nvarchar(50) NULL,
-    Ucet nvarchar(50) NULL,
     IBAN nvarchar(50) NULL,
     Swift nvarchar(20) NULL,
     BLZ nvarchar(20) NULL,
@@ -24,7 +23,8 @@ CREATE TABLE GLOBAL_BankovniUcty (
 )
 GO
 
--- A statement (Vypis.Save) and its items (Vypis.SavePolozka; FrmPlatba).
+-- A statement (Vypis.Save) and its items (Vypis.SavePolozka; FrmPlatba, which writes the symbols as
+-- numbers).
 CREATE TABLE BANKA_Vypisy (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Soubor nvarchar(1500) NULL,
@@ -67,9 +67,9 @@ CREATE TABLE BANKA_Vypisy_Polozky (
     ZaklCisloUctuProtistrany_Cislo float NULL,
     KodBankyProtistrany nvarchar(10) NULL,
     CisloUctuProtistrany nvarchar(50) NULL,
-    KonstSymbol nvarchar(20) NULL,
-    VarSymbol nvarchar(20) NULL,
-    SpecSymbol nvarchar(20) NULL,
+    KonstSymbol bigint NULL,
+    VarSymbol bigint NULL,
+    SpecSymbol bigint NULL,
     NazevPlatce nvarchar(100) NULL,
     ZpravaPrijemce_1 nvarchar(255) NULL,
     ZpravaPrijemce_2 nvarchar(255) NULL,
@@ -103,8 +103,8 @@ CREATE TABLE BANKA_Vypisy_Polozky (
 )
 GO
 
--- A payment order (PCLBankovniPrikazy.Create, FrmZamek signs it, FrmPrikaz marks it exported)
--- and its items, one a payment (CreateItem).
+-- A payment order (PCLBankovniPrikazy.Create, FrmPrikaz's AX_Zamek signs it, FrmPrikaz marks it
+-- exported) and its items, one a payment (CreateItem).
 CREATE TABLE BANKA_Prikazy (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Datum datetime NULL,

@@ -131,13 +131,17 @@ CREATE TABLE MAJETEK_Prislusenstvi (
 )
 GO
 
--- Disposal protocols and their committee members.
+-- Disposal protocols (locked by FrmLikvidace's AX_Zamek: Podepsano, who and when) and their
+-- committee members.
 CREATE TABLE MAJETEK_Likvidace (
     ID int IDENTITY(1,1) PRIMARY KEY,
     Cislo nvarchar(50) NULL,
     Datum datetime NULL,
     ID_Uzivatel int NULL,
-    Poznamka nvarchar(450) NULL
+    Poznamka nvarchar(450) NULL,
+    Podepsano int NULL,
+    Podepsano_IDUzivatel int NULL,
+    Podepsano_Datum datetime NULL
 )
 GO
 

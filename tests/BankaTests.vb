@@ -331,6 +331,111 @@ Public Class BankaTests
     End Sub
 
     ''' <summary>
+    ''' A new bank document (BankovniDoklad.Add, FrmPlatba inside the main window, as the user's
+    ''' setting opens it) of Castka from the firm's account with variable symbol VS; returns the
+    ''' open form, whose item Dispose removes.
+    ''' </summary>
+    Private Function NovaPlatba(Castka As Integer, VS As String) As IxleZa.Banka.FrmPlatba
+        Core.NETCore.Banka.BankovniDoklad.SetNew(IxleZa.Banka.PCLBankovniDoklady.GetInterface)
+        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        Try
+            Core.NETCore.Banka.BankovniDoklad.GetInterface.Add()
+        Finally
+            Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        End Try
+        Made.Insert(0, "DELETE FROM BANKA_Vypisy_Polozky WHERE ID=" & CInt(Value("SELECT max(ID) FROM BANKA_Vypisy_Polozky")))
+        Dim F = Application.OpenForms.OfType(Of IxleZa.Banka.FrmPlatba).Last
+        Find(Of Control)(F, "CboUcet").Text = "2501234567/2600"
+        Find(Of Control)(F, "nm_Castka").Text = CStr(Castka)
+        Find(Of Control)(F, "TxtVarSym").Text = VS
+        Return F
+    End Function
+
+    ''' <summary>The statement list (BANK_VYPIS, FrmSeznamVypisu) and its row of the bank item ID.</summary>
+    Private Shared Function Radek(ID As Integer, ByRef Seznam As IxleZa.Banka.FrmSeznamVypisu) As UltraGridRow
+        MainWindow.RunModule("BANK_VYPIS")
+        Seznam = Application.OpenForms.OfType(Of IxleZa.Banka.FrmSeznamVypisu).Last
+        Dim Grid = Find(Of UltraGrid)(Seznam, "Grd")
+        Dim Hledany As Func(Of UltraGridRow) = Function() Grid.Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) CInt(r.Cells("ID").Value) = ID)
+        WaitFor(Function() Hledany() IsNot Nothing)
+        Return Hledany()
+    End Function
+
+    <Fact>
+    Public Sub BANK_VYPIS_PrirazenaPlatbaJeVSeznamuSparovana()
+        ' A new item of +163, VS 4: "Přiřadit doklad" saves it (the question answered Yes) and pays
+        ' the issued invoice of 163 in full; the statement list reads the item as paired.
+        Doklad(2, "FV045-163", 163)
+        Dim F = NovaPlatba(163, "4")
+        Dim ID = CInt(Value("SELECT max(ID) FROM BANKA_Vypisy_Polozky"))
+        Modal(Of Core.EditorZaznamu)(Sub() Find(Of Button)(F, "BtnPridat").PerformClick(),
+                                     Sub(d)
+                                         Find(Of TextBox)(d, "Cislo_Dokladu").Text = "FV045-163"
+                                         Find(Of Button)(d, "BtnOK").PerformClick()
+                                     End Sub)
+        F.Close()
+        Dim Seznam As IxleZa.Banka.FrmSeznamVypisu = Nothing
+        Dim Platba = Radek(ID, Seznam)
+        Assert.Equal(100.0, CDbl(Platba.Cells("Castka_Prouctovana").Value))
+        Assert.Equal(1, CInt(Platba.Cells("StateValue").Value))
+        Seznam.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BANK_VYPIS_AutomatickeParovaniPodleVS()
+        ' An item saved with VS 20260303 keeps it as that number; the list's automatic pairing
+        ' (Sparovat_BankUhrady) finds the unpaid invoice of that variable symbol and pays it.
+        Dim Faktura = Doklad(2, "FV045-VS", 605)
+        Value("UPDATE DOKLADY SET VariabilniSymbol=N'20260303' WHERE ID=@ID", Faktura)
+        Dim F = NovaPlatba(605, "20260303")
+        Dim ID = CInt(Value("SELECT max(ID) FROM BANKA_Vypisy_Polozky"))
+        InventuraTests.Klik(Find(Of Control)(F, "btnAccept"))
+        Assert.Equal("20260303", Value("SELECT VarSymbol FROM BANKA_Vypisy_Polozky WHERE ID=@ID", ID) & "")
+        Dim Seznam As IxleZa.Banka.FrmSeznamVypisu = Nothing
+        Radek(ID, Seznam)
+        VydejkaEditorTests.ClickTool(Find(Of IxleZa.Banka.Synaptic_Banka_Vypisy)(Seznam, "Synaptic_Banka_Vypisy1"), "Sparovat_BankUhrady")
+        Assert.Equal(605.0, CDbl(Value("SELECT sum(Castka_Cizi) FROM DOKLADY_Uhrady WHERE ID_Doklad=@ID", Faktura)))
+        Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(Faktura).Uhrada)
+        Seznam.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BANK_PRIKAZY_SchvalenyPrikazSeExportuje()
+        ' An order opened from the list (Edit) can be exported only once it is approved: Zamknout on
+        ' its lock bar, confirmed with the user's password, signs it (Podepsano) and enables Export;
+        ' the export window writes the order's file (CitiBank).
+        Core.NETCore.Banka.BankovniPrikaz.SetNew(IxleZa.Banka.PCLBankovniPrikazy.GetInterface)
+        Dim ID = Prikaz()
+        Core.NETCore.Banka.BankovniPrikaz.GetInterface.Open(ID)
+        Dim F = Application.OpenForms.OfType(Of IxleZa.Banka.FrmPrikaz).Last
+        Dim Export = Find(Of Control)(F, "btnExport")
+        Assert.False(Export.Enabled)
+        ErrorBoxes(Sub() Find(Of Button)(F, "BtnZamek").PerformClick(),
+                   Sub(d)
+                       d.Controls.OfType(Of TextBox).Single.Text = "admin"
+                       CType(d.AcceptButton, Button).PerformClick()
+                   End Sub)
+        Assert.Equal(1, CInt(Value("SELECT Podepsano FROM BANKA_Prikazy WHERE ID=@ID", ID)))
+        Assert.True(Export.Enabled)
+        Dim Slozka = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-schvaleny-" & Diagnostics.Process.GetCurrentProcess.Id)
+        IO.Directory.CreateDirectory(Slozka)
+        Try
+            InventuraTests.Klik(Export)
+            Using E = Application.OpenForms.OfType(Of IxleZa.Banka.FrmExportPrikazu).Last
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(E, "Cbo_Format").SelectedIndex = 1
+                Find(Of Control)(E, "TxtUmisteni").Text = Slozka & IO.Path.DirectorySeparatorChar
+                Find(Of Infragistics.Win.Misc.UltraButton)(E, "BtnOK").PerformClick()
+            End Using
+            Assert.Contains("""2000145399""", IO.File.ReadAllText(IO.Directory.GetFiles(Slozka).Single))
+            Assert.Equal(1, CInt(Value("SELECT Export FROM BANKA_Prikazy WHERE ID=@ID", ID)))
+        Finally
+            F.Close()
+            IO.Directory.Delete(Slozka, True)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' BANK_VYPIS, Tisk and in the print window (Tisk_Vypisy, the firm's account and this month)
     ''' BtnNahled on the print form that db/ gives print group 30: the preview lists the account's
     ''' statement item of the period, not last month's nor another account's.

@@ -119,7 +119,7 @@ Public Class InventuraTests
     End Function
 
     ''' <summary>Clicks a button, or a control that acts as one (NButton), as the mouse does.</summary>
-    Private Shared Sub Klik(c As Control)
+    Friend Shared Sub Klik(c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
         Application.DoEvents()
     End Sub

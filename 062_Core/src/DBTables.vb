@@ -1,7 +1,8 @@
 ''' <summary>
-''' Tabulky, jejichz zaznamy se zamykaji pri uprave (_SysRecordLocks.TableID, AX_Zamek).
+''' Tabulky se zamkem schvaleni zaznamu (AX_Zamek); nazev clenu je nazev tabulky.
 ''' </summary>
 Public Enum DBTables
     SYSTEM_Kontakty_CislaUctu = 1
     MAJETEK_Likvidace = 2
+    BANKA_Prikazy = 5
 End Enum

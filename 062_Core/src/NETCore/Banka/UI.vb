@@ -28,7 +28,7 @@ Public Class UI
     Public Shared Function Parovani() As Boolean
         Dim dt As New DataTable
         Using cn As SqlConnection = Database.Connection
-            Dim cm As New SqlCommand("SELECT P.ID, D.ID AS ID_Doklad FROM BANKA_Vypisy_Polozky P JOIN DOKLADY D ON D.VariabilniSymbol=P.VarSymbol " &
+            Dim cm As New SqlCommand("SELECT P.ID, D.ID AS ID_Doklad FROM BANKA_Vypisy_Polozky P JOIN DOKLADY D ON D.VariabilniSymbol=CAST(P.VarSymbol AS nvarchar(20)) " &
                                      "WHERE isnull(P.VarSymbol,'')<>'' AND isnull(D.Je_Uhrazeno,0) NOT IN (@Uhrazeno) " &
                                      "AND abs(isnull(P.Castka,0)) > (SELECT isnull(sum(abs(U.Castka_Cizi)),0) FROM DOKLADY_Uhrady U WHERE U.ID_Uhrada=P.ID AND U.ID_Uhrada_Typ=@Typ) ORDER BY P.ID", cn)
             cm.Parameters.AddWithValue("@Uhrazeno", CInt(Doklady.UniversalController.StavDokladu.Uhrazeno))

@@ -1,7 +1,8 @@
 Namespace NETCore.Payments.Enums
 ''' <summary>
 ''' Druh uhrady (DOKLADY_Uhrady.ID_Uhrada_Typ): uhrady pokladnimi doklady jsou 2 (prijmovy) a 20
-''' (vydajovy), jak je ctou seznamy pokladnich dokladu.
+''' (vydajovy), jak je ctou seznamy pokladnich dokladu, platbami z bankovniho vypisu 1, jak je cte
+''' seznam vypisu (045 Synaptic_Banka_Vypisy).
 ''' </summary>
 Public Enum PaymentDocTypes
     ''' <summary>Prijmovy pokladni doklad (vydane zalohove platby).</summary>
@@ -13,7 +14,7 @@ Public Enum PaymentDocTypes
     ''' <summary>Uhrada zapsana u dokladu bez platby (prijem uhrady).</summary>
     Prijem = 1
     ''' <summary>Platba z bankovniho vypisu firmy (BANKA_Vypisy_Polozky).</summary>
-    FirmaBP = 3
+    FirmaBP = 1
     ''' <summary>Halerove vyrovnani.</summary>
     Dorovnani = 4
     ''' <summary>Zapocet (DOKLADY_Zapocty).</summary>
