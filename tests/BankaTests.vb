@@ -7,8 +7,8 @@ Imports Infragistics.Win.UltraWinGrid
 ''' liability) and an issued invoice (a receivable) of yesterday; the liability and receivable lists
 ''' (ZAVAZKY_SEZNAM, ZAVAZKY_SEZNAM_PLATIT, POHLEDAVKY_SEZNAM on Zavazky; the accounting ones on
 ''' frmDRListAccounting), a payment order listed (BANK_PRIKAZY) and exported in the CitiBank
-''' format that 045 writes itself, a statement file imported, and a statement's print preview on
-''' db/'s print form (BANK_VYPIS).
+''' format that 045 writes itself and, once approved, in Komerční banka's ABO, a statement file
+''' imported, and a statement's print preview on db/'s print form (BANK_VYPIS).
 ''' </summary>
 <Collection("Start")>
 Public Class BankaTests
@@ -404,7 +404,9 @@ Public Class BankaTests
     Public Sub BANK_PRIKAZY_SchvalenyPrikazSeExportuje()
         ' An order opened from the list (Edit) can be exported only once it is approved: Zamknout on
         ' its lock bar, confirmed with the user's password, signs it (Podepsano) and enables Export;
-        ' the export window writes the order's file (CitiBank).
+        ' the export window writes the order's file in the format the reporter chose, Komerční
+        ' banka's ABO (APO GPC): the name GetNameOfFile gives, the item's account, amount in
+        ' haléře, VS, bank code with KS, SS and message.
         Core.NETCore.Banka.BankovniPrikaz.SetNew(IxleZa.Banka.PCLBankovniPrikazy.GetInterface)
         Dim ID = Prikaz()
         Core.NETCore.Banka.BankovniPrikaz.GetInterface.Open(ID)
@@ -423,11 +425,13 @@ Public Class BankaTests
         Try
             InventuraTests.Klik(Export)
             Using E = Application.OpenForms.OfType(Of IxleZa.Banka.FrmExportPrikazu).Last
-                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(E, "Cbo_Format").SelectedIndex = 1
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(E, "Cbo_Format").SelectedIndex = 5
                 Find(Of Control)(E, "TxtUmisteni").Text = Slozka & IO.Path.DirectorySeparatorChar
                 Find(Of Infragistics.Win.Misc.UltraButton)(E, "BtnOK").PerformClick()
             End Using
-            Assert.Contains("""2000145399""", IO.File.ReadAllText(IO.Directory.GetFiles(Slozka).Single))
+            Dim Soubor = IO.Directory.GetFiles(Slozka).Single
+            Assert.Equal("KB_" & CDate(Value("SELECT Datum FROM BANKA_Prikazy WHERE ID=@ID", ID)).ToString("ddMMyyyy_hhmm") & "_2501234567_2600.kpc", IO.Path.GetFileName(Soubor).TrimStart("\"c))
+            Assert.Contains("19-2000145399 121000 1045 08000308 0 AV:Dodavatel Banka", IO.File.ReadAllLines(Soubor, System.Text.Encoding.GetEncoding(1250)))
             Assert.Equal(1, CInt(Value("SELECT Export FROM BANKA_Prikazy WHERE ID=@ID", ID)))
         Finally
             F.Close()
