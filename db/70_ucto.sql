@@ -20,6 +20,19 @@ ALTER TABLE UCTO_Denik ADD
     PocitatvPocatecnimStavu int NULL,
     GUID nvarchar(50) NULL
 GO
+-- A journal row written with its full accounts only (021's template posting) gets the bare account
+-- numbers as Core's re-post (Accounting.Uctovani) gives them: characters 9 to 14 of the full account.
+CREATE TRIGGER TR_UCTO_Denik_Ucty ON UCTO_Denik AFTER UPDATE AS
+BEGIN
+    SET NOCOUNT ON
+    IF EXISTS (SELECT ID FROM inserted WHERE (UCT_MD_Raw IS NULL AND SUBSTRING(UCT_MD, 9, 6) <> '') OR (UCT_DL_Raw IS NULL AND SUBSTRING(UCT_DL, 9, 6) <> ''))
+    BEGIN
+        UPDATE D SET UCT_MD_Raw = isnull(D.UCT_MD_Raw, nullif(SUBSTRING(D.UCT_MD, 9, 6), '')),
+                     UCT_DL_Raw = isnull(D.UCT_DL_Raw, nullif(SUBSTRING(D.UCT_DL, 9, 6), ''))
+        FROM UCTO_Denik D JOIN inserted I ON I.ID = D.ID
+    END
+END
+GO
 ALTER TABLE UCTO_Denik_Archiv ADD
     UCT_MD_Raw nvarchar(20) NULL,
     UCT_DL_Raw nvarchar(20) NULL,

@@ -6,6 +6,9 @@
 -- (Vypocet_Alg: line IDs joined by + - ( ), as ctlDefiniceRozvaha and the statement generators read it).
 ALTER TABLE UCTO_VYKAZ_Rozvaha ADD ID_Stredisko int NULL
 GO
+-- A compiled P&L statement's cost centre (AccountingResultEconomic stores it).
+ALTER TABLE UCTO_VYKAZ_Vysledovka ADD ID_Stredisko int NULL
+GO
 ALTER TABLE UCTO_SBL_Rozvaha ADD Vypocet_Alg nvarchar(500) NULL
 GO
 ALTER TABLE UCTO_SBL_Vysledovka ADD Vypocet_Alg nvarchar(500) NULL

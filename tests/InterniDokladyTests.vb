@@ -111,6 +111,41 @@ Public Class InterniDokladyTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A document whose type has a posting template (518901 MD / 321901 D 1 000, 343901 MD / 321901 D
+    ''' 210, full accounts as the template holds them) is posted from it on picking the type, and the
+    ''' ledger (UCTO_HLAVNIKNIHA) counts the entries on their accounts.
+    ''' </summary>
+    <Fact>
+    Public Sub OstDoklady_APostingFromTheTypesTemplateReachesTheLedger()
+        Dim Typ = CInt(Value("INSERT INTO DOKLADY_CIS_InterniDoklady (Nazev) VALUES (N'Test 021 Ložiska'); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO DOKLADY_InterniDoklady_Predkontace (ID_TypDokladu, UCT_MD, UCT_DL, Castka, Text) VALUES " &
+              "(@ID, '000-000-518901-000', '000-000-321901-000', 1000, N'Ložiska'), (@ID, '000-000-343901-000', '000-000-321901-000', 210, N'DPH')", Typ)
+        Dim ID As Integer
+        Try
+            Using F As New FrmList_InterniDoklady
+                F.Show()
+                Application.DoEvents()
+                ClickTool(Find(Of Ralrolix_Banka_InterniDoklady)(F, "Synaptic_Banka_OstatniDoklady1"), "Add")
+                Dim K = Karta(PartnerA, True, 1210, "2104", "Test 021 šablona")
+                Answering(DialogResult.Yes, Sub() Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(K, "Cbo_Zarazeni").Value = Typ)
+                Find(Of Button)(K, "BtnOK").PerformClick()
+            End Using
+            ID = Doklad("Test 021 šablona")
+            Assert.Equal("518901", Value("SELECT UCT_MD_Raw FROM UCTO_Denik WHERE ID_Doklad=@ID AND UCT_MD='000-000-518901-000'", ID) & "")
+            Using Kniha As New IxleZa.Ucto.FrmHlavniUcetniKniha
+                Kniha.Show()
+                Klik(Find(Of Control)(Kniha, "btnNacist"))
+                Dim Ucty = Find(Of UltraGrid)(Kniha, "Grd").Rows.Cast(Of UltraGridRow).Where(Function(r) r.IsDataRow).ToDictionary(Function(r) Trim(r.Cells("Ucet").Value & ""))
+                Assert.Equal(1000D, CDec(Ucty("518901").Cells("ObratRokMD").Value))
+                Assert.Equal(1210D, CDec(Ucty("321901").Cells("ObratRokDL").Value))
+            End Using
+        Finally
+            Value("DELETE FROM UCTO_Denik WHERE ID_Doklad=@ID", ID)
+            Value("DELETE FROM DOKLADY_InterniDoklady_Predkontace WHERE ID_TypDokladu=@ID; DELETE FROM DOKLADY_CIS_InterniDoklady WHERE ID=@ID", Typ)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub NewDocument_LinkedToPartnerCardWithoutPartner_StaysOpenAndCancelRemovesIt()
         Using F As New FrmList_InterniDoklady

@@ -66,6 +66,10 @@ Public Class MajetekTests
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' A new asset saved with no centre picked; its price entered on its card as the receipt
+    ''' movement ("Prvotní příjem", kind 8), which gives it its purchase and its entry price.
+    ''' </summary>
     <Fact>
     Public Sub EVIDENCE_MAJETEK_NovyMajetekSeOdpisovymPlanem()
         Dim Skupina2 = CInt(Value("SELECT ID FROM MAJETEK_OdpisoveSkupiny WHERE Nazev=N'2'"))
@@ -73,9 +77,8 @@ Public Class MajetekTests
             Dialogy(Sub() Nastroj(F, "Add"),
                     Sub(Karta)
                         Find(Of Control)(Karta, "TxtPopis").Text = "MAJ039 Lis"
-                        Find(Of UltraComboEditor)(Karta, "CboStredisko").SelectedIndex = 0
-                        Find(Of Control)(Karta, "nm_CenaPorizovací").Text = "100000"
-                        Find(Of Control)(Karta, "nm_CenaVstupni").Text = "100000"
+                        ' The save reads the centre list's selected item (the list's first centre).
+                        Assert.NotNull(Find(Of UltraComboEditor)(Karta, "CboStredisko").SelectedItem)
                         Karta.DialogResult = DialogResult.OK
                     End Sub)
             Dim ID = CInt(Value("SELECT ID FROM MAJETEK WHERE Popis=N'MAJ039 Lis'"))
@@ -87,13 +90,20 @@ Public Class MajetekTests
             Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CStr(r.Cells("Nazev").Value) = "MAJ039 Lis").Selected = True
             Dialogy(Sub() Nastroj(F, "Edit"),
                     Sub(Karta)
+                        Nastroj(Find(Of Majetek_Pohyby)(Karta, "Majetek_Pohyby1"), "Add")
                         Navrhnout(Karta, Skupina2)
                         Karta.DialogResult = DialogResult.OK
+                    End Sub,
+                    Sub(Pohyb)
+                        Find(Of UltraComboEditor)(Pohyb, "CboDruh").Value = 8
+                        Find(Of UltraNumericEditor)(Pohyb, "nm_Castka").Value = 120000
+                        Klik(Find(Of Control)(Pohyb, "BtnOK"))
                     End Sub)
-            ' Group 2, straight-line: 5 years, 11 % of 100 000 in the first, 22.25 % in each later year.
+            ' Group 2, straight-line: 5 years, 11 % of 120 000 in the first, 22.25 % in each later year.
             Assert.Equal(5, CInt(Value("SELECT count(*) FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID AND ID_TypOdpisu=2", ID)))
-            Assert.Equal(100000.0, CDbl(Value("SELECT sum(Castka) FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID", ID)))
-            Assert.Equal(11000.0, CDbl(Value("SELECT Castka FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID AND Datum=(SELECT min(Datum) FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID)", ID)))
+            Assert.Equal(120000.0, CDbl(Value("SELECT sum(Castka) FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID", ID)))
+            Assert.Equal(13200.0, CDbl(Value("SELECT Castka FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID AND Datum=(SELECT min(Datum) FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID)", ID)))
+            Assert.Equal(4, CInt(Value("SELECT count(*) FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID AND Castka=26700", ID)))
             Assert.Equal(5, CInt(Value("SELECT count(*) FROM MAJETEK_Pohyby WHERE ID_Majetek=@ID AND ID_Druh=5", ID)))
         End Using
     End Sub

@@ -152,6 +152,33 @@ Public Class PersonalistikaTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A new employment entered on the card (indefinite, class T5, 25 000, 40 h) is saved with no
+    ''' wage group picked: the list's empty item.
+    ''' </summary>
+    <Fact>
+    Public Sub Zamestnanci_AnEmploymentEnteredOnTheCardIsSaved()
+        Dim ID = CInt(Value("INSERT INTO UZIVATELE (RC1, Jmeno, Prijmeni, Je_Zamestnanec, Je_Zamestnanec_Aktivni) VALUES ('6006063456', N'Eva', N'Malá', 1, 1); SELECT SCOPE_IDENTITY()"))
+        Dim Trida = CInt(Value("INSERT INTO a_Ciselnik (CiselnikID, Val_1) VALUES (34005, N'T5'); SELECT SCOPE_IDENTITY()"))
+        Try
+            Using Karta As New Zamestnanci.frmZamestnanec(ID, False)
+                Karta.Show()
+                Application.DoEvents()
+                Dialogy(Sub() Nastroj(Find(Of ctlPracovniPomery)(Karta, "CtlPracovniPomery1"), "Add"),
+                        Sub(Pomer)
+                            Find(Of Infragistics.Win.UltraWinSchedule.UltraCalendarCombo)(Pomer, "cboPracVznik").Value = Now.Date
+                            Find(Of UltraComboEditor)(Pomer, "cboPlatovaTrida").Value = Trida
+                            Find(Of Ixleza.Controls.INumericEditor)(Pomer, "tZaklPlat").Value = 25000
+                            Find(Of Ixleza.Controls.INumericEditor)(Pomer, "tDPU").Value = 40
+                            Klik(Find(Of Control)(Pomer, "BtnOK"))
+                        End Sub)
+            End Using
+            Assert.Equal(25000.0, CDbl(Value("SELECT ZakladniPlat FROM PERSONALISTIKA_PracovniPomer WHERE ID_Zamestnanec=@ID AND PlatovaTrida=" & Trida & " AND Druh=0 AND ID_MzdovaSkupina=-1", ID)))
+        Finally
+            Value("DELETE FROM a_Ciselnik WHERE ID=@ID", Trida)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ZamestnanciKontakty_ContactsEnteredOnTheCardAreShown()
         Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")

@@ -520,6 +520,30 @@ Public Class UctoTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A P&amp;L statement made for this year from the statements' window ("Výsledovka", then "Vytvořit
+    ''' výkaz") is saved with its period and its centre (all: -1), with no error box.
+    ''' </summary>
+    <Fact>
+    Public Sub UCTO_VYKAZY_AProfitAndLossStatementIsMadeWithoutAnErrorBox()
+        Dim Vykaz As Integer = -1
+        Try
+            Using F = Open(New FrmVykazy)
+                Klik(Find(Of Control)(F, "NButton1"))
+                Using V = Application.OpenForms.OfType(Of frmVysledovka).Last
+                    Assert.Empty(ErrorBoxes(Sub()
+                                                Klik(Find(Of Control)(V, "btnVytvorit"))
+                                                Cekej(Function() Find(Of Control)(V, "lblImportInfo").Text = "Hotovo.")
+                                            End Sub))
+                End Using
+            End Using
+            Vykaz = CInt(Value("SELECT max(ID) FROM UCTO_VYKAZ_Vysledovka"))
+            Assert.Equal(Now.Year, CInt(Value("SELECT Obdobi_Rok FROM UCTO_VYKAZ_Vysledovka WHERE ID=@ID AND ID_Typ=1 AND ID_Stredisko=-1", Vykaz)))
+        Finally
+            Value("DELETE FROM UCTO_VYKAZ_Vysledovka_Polozky WHERE ID_Vysledovka=@ID; DELETE FROM UCTO_VYKAZ_Vysledovka WHERE ID=@ID", Vykaz)
+        End Try
+    End Sub
+
     ''' <summary>A new statement of this month made in window F through its tool "Nová"; returns its ID.</summary>
     Private Shared Function NoveHlaseni(F As frmKontrolniHlaseni) As Integer
         ' No manual totals of section C: the editors stand at 0 (the stand-in's editor starts empty).

@@ -408,7 +408,7 @@ Partial Public Class FrmInterniDoklad
                 ' Template postings always pass recipe type 0.
                 Dim tmpTypReceptury As Integer = 0
 
-                Prouctovat(tmpStredisko, tmpIDTypUctovani, tmpUCT_DL, tmpUCT_MD, tmpCastka, tmpText, tmpTypReceptury)
+                Prouctovat(tmpStredisko, tmpIDTypUctovani, tmpUCT_MD, tmpUCT_DL, tmpCastka, tmpText, tmpTypReceptury)
             End While
 
             ' The reader must be closed before the same command opens the payments reader.

@@ -51,7 +51,7 @@ Public Class UI
         Cbo.Value = Vybrany
     End Sub
 
-    ''' <summary>Druhy obdobi (den, tyden, mesic, ctvrtleti, pololeti, rok); s PrazdnaPolozka i -1.</summary>
+    ''' <summary>Druhy obdobi (den, tyden, mesic, ctvrtleti, pololeti, rok); s PrazdnaPolozka i -1. Vybere Vybrany, jinak prvni polozku.</summary>
     Public Shared Sub FillListOfPeriodTypes(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal Vybrany As Integer, ByVal PrazdnaPolozka As Boolean)
         Cbo.Items.Clear()
         If PrazdnaPolozka Then Cbo.Items.Add(-1, "")
@@ -60,6 +60,8 @@ Public Class UI
             Cbo.Items.Add(i + 1, Ixleza.Controls.TSaver.TranslateObject(nazvy(i)))
         Next
         Cbo.Value = Vybrany
+        ' Neni-li Vybrany v seznamu (nova licence), zustane vybrana prvni polozka: volajici ctou SelectedItem bez kontroly.
+        If Cbo.SelectedItem Is Nothing AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
     End Sub
 
     ''' <summary>Obdobi fakturace (tyden az rok), jako FillListOfPeriodTypes.</summary>

@@ -39,7 +39,7 @@ Public Class UI
     End Function
     ''' <summary>
     ''' Naplni Cbo dopravami (DOPRAVA_CIS_SeznamDoprav: hodnota ID, text NazevDopravy) a vybere
-    ''' IDDoprava. S PrazdnaPolozka je na zacatku polozka -1 s textem TextPrazdne.
+    ''' IDDoprava (jinak prvni polozku). S PrazdnaPolozka je na zacatku polozka -1 s textem TextPrazdne.
     ''' </summary>
     Public Shared Sub FillListOfDopravy(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDDoprava As Integer, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal TextPrazdne As String = "")
         Cbo.Items.Clear()
@@ -57,6 +57,8 @@ Public Class UI
         For i As Integer = 0 To Cbo.Items.Count - 1
             If CInt(Cbo.Items(i).DataValue) = IDDoprava Then Cbo.SelectedIndex = i
         Next
+        ' Neni-li IDDoprava v seznamu (novy doklad bez dopravy), zustane vybrana prvni polozka: doklady ctou SelectedItem bez kontroly.
+        If Cbo.SelectedItem Is Nothing AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
     End Sub
 End Class
 End Namespace

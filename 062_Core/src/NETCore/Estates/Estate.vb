@@ -106,11 +106,15 @@ Public Class Estate
                 "@IDMajetek", IDMajetek, "@Typ", CInt(Typ), "@Datum", Datum, "@Castka", Castka, "@Poznamka", Poznamka & "", "@IDUzivatel", CurrentConnection.mdCurrent.User.ID, "@ID", ID)
     End Sub
 
-    ''' <summary>Vyplni pohyb majetku ID (druh, likvidacni protokol, uzivatel, datum, castka, poznamka, doklad).</summary>
+    ''' <summary>
+    ''' Vyplni pohyb majetku ID (druh, likvidacni protokol, uzivatel, datum, castka, poznamka, doklad).
+    ''' Prvotni prijem (druh 8) dava majetku i porizovaci cenu (Cena); jeho smazani ji nuluje (039 Majetek_Pohyby).
+    ''' </summary>
     Public Shared Sub AddPohybMajetku(ByVal ID As Integer, ByVal IDMajetek As Integer, ByVal IDDruh As Integer, ByVal IDLikvidacniProtokol As Integer, ByVal IDUzivatel As Integer, ByVal Datum As Object, ByVal Castka As String, ByVal Poznamka As String, ByVal IDDoklad As Integer)
         Hodnota("UPDATE MAJETEK_Pohyby SET ID_Majetek=@IDMajetek, ID_Druh=@Druh, ID_LikvidacniProtokol=@Protokol, ID_Uzivatel=@IDUzivatel, Datum=@Datum, Castka=@Castka, Poznamka=@Poznamka, ID_Doklad=@IDDoklad WHERE ID=@ID",
                 "@IDMajetek", IDMajetek, "@Druh", IDDruh, "@Protokol", IDLikvidacniProtokol, "@IDUzivatel", IDUzivatel, "@Datum", If(Datum Is Nothing, CObj(DBNull.Value), Datum),
                 "@Castka", Database.cSysnum(Castka & ""), "@Poznamka", Poznamka & "", "@IDDoklad", IDDoklad, "@ID", ID)
+        If IDDruh = 8 Then Hodnota("UPDATE MAJETEK SET Cena=@Castka WHERE ID=@ID", "@Castka", Database.cSysnum(Castka & ""), "@ID", IDMajetek)
     End Sub
 
 End Class

@@ -5,7 +5,7 @@ Namespace NETCore.Salaries
 Public Class UI
 
     ''' <summary>
-    ''' Naplni combo mzdovymi skupinami (hodnota ID, text Nazev) a vybere IDVybrana; na zacatku je
+    ''' Naplni combo mzdovymi skupinami (hodnota ID, text Nazev) a vybere IDVybrana (jinak prvni); na zacatku je
     ''' polozka s hodnotou IDPrazdne (bez skupiny).
     ''' </summary>
     Public Shared Sub FillListOfSallaryGroups(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDVybrana As Integer, ByVal IDPrazdne As Integer)
@@ -22,6 +22,8 @@ Public Class UI
             Database.Close(rd, cm)
         End Try
         Cbo.Value = IDVybrana
+        ' Neni-li IDVybrana v seznamu (novy pracovni pomer), zustane vybrana prvni polozka: volajici ctou SelectedItem bez kontroly.
+        If Cbo.SelectedItem Is Nothing AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
     End Sub
 
 End Class

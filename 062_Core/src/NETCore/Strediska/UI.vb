@@ -5,7 +5,7 @@ Namespace NETCore.Strediska
 Public Class UI
 
     ''' <summary>
-    ''' Naplni combo strediska (hodnota ID, text cislo a nazev) a vybere IDStredisko. S
+    ''' Naplni combo strediska (hodnota ID, text cislo a nazev) a vybere IDStredisko (jinak prvni). S
     ''' PrazdnaPolozka je na zacatku polozka s hodnotou -1 a textem TextPrazdne (napr. "všechny").
     ''' </summary>
     Public Shared Sub FillListOfStrediska(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDStredisko As Integer, Optional ByVal PrazdnaPolozka As Boolean = False, Optional ByVal TextPrazdne As String = "")
@@ -22,6 +22,8 @@ Public Class UI
             Database.Close(rd, cm)
         End Try
         Cbo.Value = IDStredisko
+        ' Neni-li IDStredisko v seznamu (majetek bez strediska), zustane vybrana prvni polozka: volajici ctou SelectedItem bez kontroly.
+        If Cbo.SelectedItem Is Nothing AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
     End Sub
 
     ''' <summary>

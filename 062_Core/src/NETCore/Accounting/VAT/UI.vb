@@ -6,7 +6,7 @@ Namespace NETCore.Accounting.VAT
 Public Class UI
     Inherits Core.[Shared].Ucto.DPH.UI
 
-    ''' <summary>Naplni seznam sazbami DPH (text procento) a vybere IDSelected.</summary>
+    ''' <summary>Naplni seznam sazbami DPH (text procento) a vybere IDSelected (jinak prvni sazbu).</summary>
     Public Shared Sub FillListOfVATTaxes(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer)
         Cbo.Items.Clear()
         Dim cm As New SqlCommand("SELECT ID, Hodnota FROM GLOBAL_DPH_Sazby ORDER BY Hodnota", Database.Connection)
@@ -20,6 +20,8 @@ Public Class UI
             Database.Close(rd, cm)
         End Try
         Cbo.Value = IDSelected
+        ' Neni-li IDSelected v seznamu (nenastavena vychozi sazba, -1), zustane vybrana prvni sazba: polozky ctou SelectedItem bez kontroly.
+        If Cbo.SelectedItem Is Nothing AndAlso Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
     End Sub
 
     ''' <summary>Procento sazby IDSazba pro doklad partnera IDPartner (sazba sama).</summary>
