@@ -55,10 +55,7 @@ Public Class FrmDochazkaAkceEdit
 
     ''' <summary>Hodnotou položky je ID, zobrazuje se druhý sloupec dotazu.</summary>
     Private Sub NaplnitSeznam(ByVal Cbo As Infragistics.Win.UltraWinGrid.UltraCombo, ByVal SQL As String)
-        Dim sqlDA As New System.Data.SqlClient.SqlDataAdapter(SQL, NETCore.Database.Connection)
-        Dim Tbl As New System.Data.DataTable
-        sqlDA.Fill(Tbl)
-        NETCore.Database.Close(sqlDA)
+        Dim Tbl As System.Data.DataTable = NETCore.Database.Tabulka(SQL)
         Cbo.DataSource = Tbl
         Cbo.ValueMember = "ID"
         Cbo.DisplayMember = Tbl.Columns(1).ColumnName
@@ -69,16 +66,9 @@ Public Class FrmDochazkaAkceEdit
         ' Den z kalendáře, čas z editorů hodin a minut (14 a "05" je 14:05).
         Dim DatumZacatekAkce As System.DateTime = CDate(dtmAkce.Value).Date.AddHours(CInt(Akce_Hodiny.Value)).AddMinutes(CInt(Akce_Minuty.Value))
         Dim DatumKonecAkce As System.DateTime = CDate(dtmProtiAkce.Value).Date.AddHours(CInt(ProtiAkce_Hodiny.Value)).AddMinutes(CInt(Protiakce_Minuty.Value))
-        Dim sqlC As New System.Data.SqlClient.SqlCommand("UPDATE PERSONALISTIKA_VykazPrace_Detaily SET ID_Uzivatel=@ID_Uzivatel, ID_Smena=@ID_Smena, Datum=@Datum, ID_Akce=@ID_Akce, DatumProtiAkce=@DatumProtiAkce, ID_ProtiAkce=@ID_ProtiAkce WHERE ID=@ID", NETCore.Database.Connection)
-        sqlC.Parameters.AddWithValue("@ID_Uzivatel", If(cboUzivatel.Value, DBNull.Value))
-        sqlC.Parameters.AddWithValue("@ID_Smena", If(cboSmena.Value, DBNull.Value))
-        sqlC.Parameters.AddWithValue("@Datum", DatumZacatekAkce)
-        sqlC.Parameters.AddWithValue("@ID_Akce", If(cboAkcePocatek.Value, DBNull.Value))
-        sqlC.Parameters.AddWithValue("@DatumProtiAkce", DatumKonecAkce)
-        sqlC.Parameters.AddWithValue("@ID_ProtiAkce", If(UltraCombo1.Value, DBNull.Value))
-        sqlC.Parameters.AddWithValue("@ID", iID)
-        sqlC.ExecuteNonQuery()
-        NETCore.Database.Close(sqlC)
+        NETCore.Database.Execute("UPDATE PERSONALISTIKA_VykazPrace_Detaily SET ID_Uzivatel=@ID_Uzivatel, ID_Smena=@ID_Smena, Datum=@Datum, ID_Akce=@ID_Akce, DatumProtiAkce=@DatumProtiAkce, ID_ProtiAkce=@ID_ProtiAkce WHERE ID=@ID",
+                                 "@ID_Uzivatel", cboUzivatel.Value, "@ID_Smena", cboSmena.Value, "@Datum", DatumZacatekAkce, "@ID_Akce", cboAkcePocatek.Value,
+                                 "@DatumProtiAkce", DatumKonecAkce, "@ID_ProtiAkce", UltraCombo1.Value, "@ID", iID)
     End Sub
 #End Region
 
