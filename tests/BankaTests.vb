@@ -7,7 +7,8 @@ Imports Infragistics.Win.UltraWinGrid
 ''' liability) and an issued invoice (a receivable) of yesterday; the liability and receivable lists
 ''' (ZAVAZKY_SEZNAM, ZAVAZKY_SEZNAM_PLATIT, POHLEDAVKY_SEZNAM on Zavazky; the accounting ones on
 ''' frmDRListAccounting), a payment order listed (BANK_PRIKAZY) and exported in the CitiBank
-''' format that 045 writes itself and, once approved, in Komerční banka's ABO, a statement file
+''' format that 045 writes itself and, once approved, in Komerční banka's ABO (Česká spořitelna's the
+''' same) and as Tatra banka's SEPA XML, a statement file
 ''' imported, and a statement's print preview on db/'s print form (BANK_VYPIS).
 ''' </summary>
 <Collection("Start")>
@@ -16,6 +17,7 @@ Public Class BankaTests
 
     Private ReadOnly Made As New List(Of String)
     Private ReadOnly Partner, Zavazek, Pohledavka, Ucet As Integer
+    Private ReadOnly ExportSlozka As String = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-export-" & Diagnostics.Process.GetCurrentProcess.Id)
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
@@ -30,6 +32,7 @@ Public Class BankaTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        If IO.Directory.Exists(ExportSlozka) Then IO.Directory.Delete(ExportSlozka, True)
         Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")")
         Value("DELETE FROM BANKA_Vypisy_Polozky WHERE ID_Vypis IN (SELECT ID FROM BANKA_Vypisy WHERE CisloUctu LIKE '%2501234567%')")
         Value("DELETE FROM BANKA_Vypisy WHERE CisloUctu LIKE '%2501234567%'")
@@ -437,6 +440,60 @@ Public Class BankaTests
             F.Close()
             IO.Directory.Delete(Slozka, True)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The order of Prikaz with a second item, 18 150 to 2001234567/0300 with VS 20260303.
+    ''' </summary>
+    Private Function PrikazSeDvemaPolozkami() As Integer
+        Dim ID = Prikaz()
+        Value("INSERT INTO BANKA_Prikazy_Polozky (ID_Prikaz, ID_Kontakt, Cil_Ucet_Cislo, Cil_Ucet_KodBanky, Castka, ID_Mena, Mena, VariabilniSymbol) VALUES (" & ID & ", " & Partner & ", N'2001234567', N'0300', 18150, 1, N'CZK', N'20260303')")
+        Return ID
+    End Function
+
+    ''' <summary>Exports the order from 045's export window in the format of list index Format into a folder of its own; returns the file.</summary>
+    Private Function Exportovat(ID As Integer, Format As Integer) As String
+        Dim Slozka = IO.Path.Combine(ExportSlozka, CStr(Format)) & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(Slozka)
+        Using E As New IxleZa.Banka.FrmExportPrikazu(ID)
+            E.Show()
+            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(E, "Cbo_Format").SelectedIndex = Format
+            Find(Of Control)(E, "TxtUmisteni").Text = Slozka
+            Find(Of Infragistics.Win.Misc.UltraButton)(E, "BtnOK").PerformClick()
+        End Using
+        Return IO.Directory.GetFiles(Slozka).Single
+    End Function
+
+    <Fact>
+    Public Sub BANK_PRIKAZY_CeskaSporitelnaPiseABOJakoKomercniBanka()
+        ' Format 5 (Česká spořitelna, list index 6) writes the ABO lines of format 9 (index 5).
+        Dim ID = PrikazSeDvemaPolozkami()
+        Dim Soubor = Exportovat(ID, 6)
+        Assert.StartsWith("CeskaSporitelna_", IO.Path.GetFileName(Soubor).TrimStart("\"c))
+        Dim Radky = IO.File.ReadAllLines(Soubor, System.Text.Encoding.GetEncoding(1250))
+        Assert.Equal(7, Radky.Length)
+        Assert.Equal(IO.File.ReadAllLines(Exportovat(ID, 5), System.Text.Encoding.GetEncoding(1250)), Radky)
+    End Sub
+
+    <Fact>
+    Public Sub BANK_PRIKAZY_TatraBankaPiseSepaXml()
+        ' Format 6 (Tatra banka, list index 7): pain.001.001.03 from the firm's IBAN and Swift, a
+        ' transfer an item with the payee's Czech IBAN, amount and symbols, count and sum in both headers.
+        Value("UPDATE GLOBAL_BankovniUcty SET IBAN=N'CZ67 2600 0000 0025 0123 4567', Swift=N'CITICZPX' WHERE ID=" & Ucet)
+        Dim ID = PrikazSeDvemaPolozkami()
+        Dim ns As XNamespace = "urn:iso:std:iso:20022:tech:xsd:pain.001.001.03"
+        Dim Zprava = XDocument.Load(Exportovat(ID, 7)).Root.Element(ns + "CstmrCdtTrfInitn")
+        Dim Platba = Zprava.Element(ns + "PmtInf")
+        For Each Hlavicka In {Zprava.Element(ns + "GrpHdr"), Platba}
+            Assert.Equal("2", Hlavicka.Element(ns + "NbOfTxs").Value)
+            Assert.Equal("19360.00", Hlavicka.Element(ns + "CtrlSum").Value)
+        Next
+        Assert.Equal(CDate(Value("SELECT Datum_Splatnost FROM BANKA_Prikazy WHERE ID=@ID", ID)).ToString("yyyy-MM-dd"), Platba.Element(ns + "ReqdExctnDt").Value)
+        Assert.Equal("CZ6726000000002501234567", Platba.Element(ns + "DbtrAcct").Value)
+        Assert.Equal("CITICZPX", Platba.Element(ns + "DbtrAgt").Value)
+        Assert.Equal({"CZ6508000000192000145399 1210.00 CZK /VS/1045/KS/0308 Dodavatel Banka", "CZ2003000000002001234567 18150.00 CZK /VS/20260303 "},
+                     Platba.Elements(ns + "CdtTrfTxInf").Select(Function(t) t.Element(ns + "CdtrAcct").Value & " " & t.Descendants(ns + "InstdAmt").Single.Value & " " & t.Descendants(ns + "InstdAmt").Single.@Ccy & " " &
+                                                                             t.Descendants(ns + "EndToEndId").Single.Value & " " & t.Descendants(ns + "Ustrd").SingleOrDefault?.Value))
     End Sub
 
     ''' <summary>

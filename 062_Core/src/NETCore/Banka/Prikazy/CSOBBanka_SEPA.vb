@@ -1,12 +1,11 @@
 Namespace NETCore.Banka.Prikazy
 ''' <summary>
-''' Export prikazu k uhrade (BANKA_Prikazy) do souboru banky CSOBBanka_SEPA. Format souboru teto banky
-''' zadny soubor projektu neukazuje, proto zde neni napsan: export oznami, ze format neni k
-''' dispozici. Formaty, ktere cast Banka sama zapisuje (Citibank, Zivnobanka), jsou v 045.
+''' Export prikazu k uhrade (BANKA_Prikazy) do souboru banky CSOBBanka_SEPA: SEPA prevod (pain.001.001.03),
+''' ktery zapisuje SEPA.
 ''' </summary>
 Public Class CSOBBanka_SEPA
     Public Shared Sub ExportPrikazu(ByVal IDPrikaz As Integer, ByVal Soubor As String)
-        Throw New NotSupportedException("Formát exportu příkazů pro banku CSOBBanka_SEPA není k dispozici.")
+        SEPA.ExportPrikazu(IDPrikaz, Soubor)
     End Sub
 End Class
 End Namespace

@@ -1,12 +1,11 @@
 Namespace NETCore.Banka.Prikazy
 ''' <summary>
-''' Export prikazu k uhrade (BANKA_Prikazy) do souboru banky CeskaSporitelna. Format souboru teto banky
-''' zadny soubor projektu neukazuje, proto zde neni napsan: export oznami, ze format neni k
-''' dispozici. Formaty, ktere cast Banka sama zapisuje (Citibank, Zivnobanka), jsou v 045.
+''' Export prikazu k uhrade (BANKA_Prikazy) do souboru Ceske sporitelny (a CSOB, format 2): tuzemsky
+''' prikaz ve formatu ABO (.kpc), ktery zapisuje KomercniBanka (varianta APO GPC).
 ''' </summary>
 Public Class CeskaSporitelna
     Public Shared Sub ExportPrikazu(ByVal IDPrikaz As Integer, ByVal Soubor As String)
-        Throw New NotSupportedException("Formát exportu příkazů pro banku CeskaSporitelna není k dispozici.")
+        KomercniBanka.ExportPrikazu(IDPrikaz, Soubor, True)
     End Sub
 End Class
 End Namespace
