@@ -401,6 +401,27 @@ Public Class BankaTests
     End Sub
 
     <Fact>
+    Public Sub BANK_VYPIS_AutomatickeParovaniVydaneFakturyPodleCislaBezNul()
+        ' An invoice made as 052 makes it (Core's Create numbers it, FA000006) gets VS 000006; an
+        ' item of its amount with VS 6 (the statement's number) is paired automatically and pays it.
+        Dim Faktura = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.IDPartner = Partner, .IDPrijemce = Partner})
+        Made.Insert(0, "DELETE FROM DOKLADY WHERE ID=" & Faktura)
+        Made.Insert(0, "DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=" & Faktura & "; DELETE FROM DOKLADY_CustomInfo WHERE ID_Doklad=" & Faktura)
+        Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Faktura, -1, -1, 3, 1, "", 0, 607, 607, 1, 0, False, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+        Core.NETCore.Doklady.Vydane.Doklad.PrepocetDokladu(Faktura)
+        Dim VS = Value("SELECT VariabilniSymbol FROM DOKLADY WHERE ID=@ID", Faktura) & ""
+        Assert.Equal(Core.NETCore.Doklady.Vydane.Doklad.CisloDokladu(Faktura).Replace("FA", ""), VS)
+        Dim F = NovaPlatba(607, CLng(VS).ToString)
+        Dim ID = CInt(Value("SELECT max(ID) FROM BANKA_Vypisy_Polozky"))
+        InventuraTests.Klik(Find(Of Control)(F, "btnAccept"))
+        Dim Seznam As IxleZa.Banka.FrmSeznamVypisu = Nothing
+        Radek(ID, Seznam)
+        VydejkaEditorTests.ClickTool(Find(Of IxleZa.Banka.Synaptic_Banka_Vypisy)(Seznam, "Synaptic_Banka_Vypisy1"), "Sparovat_BankUhrady")
+        Assert.Equal(Core.NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno, Core.NETCore.Doklady.UniversalController.Castka(Faktura).Uhrada)
+        Seznam.Close()
+    End Sub
+
+    <Fact>
     Public Sub BANK_PRIKAZY_SchvalenyPrikazSeExportuje()
         ' An order opened from the list (Edit) can be exported only once it is approved: Zamknout on
         ' its lock bar, confirmed with the user's password, signs it (Podepsano) and enables Export;

@@ -23,12 +23,13 @@ Public Class UI
 
     ''' <summary>
     ''' Automaticke parovani: kazda platba, ktera jeste neni cela sparovana, se sparuje s
-    ''' neuhrazenym dokladem se stejnym variabilnim symbolem. True, kdyz se neco sparovalo.
+    ''' neuhrazenym dokladem se stejnym variabilnim symbolem (vypis ho drzi jako cislo, u dokladu se
+    ''' uvodni nuly nepocitaji: 6 = 000006). True, kdyz se neco sparovalo.
     ''' </summary>
     Public Shared Function Parovani() As Boolean
         Dim dt As New DataTable
         Using cn As SqlConnection = Database.Connection
-            Dim cm As New SqlCommand("SELECT P.ID, D.ID AS ID_Doklad FROM BANKA_Vypisy_Polozky P JOIN DOKLADY D ON D.VariabilniSymbol=CAST(P.VarSymbol AS nvarchar(20)) " &
+            Dim cm As New SqlCommand("SELECT P.ID, D.ID AS ID_Doklad FROM BANKA_Vypisy_Polozky P JOIN DOKLADY D ON REPLACE(LTRIM(REPLACE(D.VariabilniSymbol, '0', ' ')), ' ', '0')=CAST(P.VarSymbol AS nvarchar(20)) " &
                                      "WHERE isnull(P.VarSymbol,'')<>'' AND isnull(D.Je_Uhrazeno,0) NOT IN (@Uhrazeno) " &
                                      "AND abs(isnull(P.Castka,0)) > (SELECT isnull(sum(abs(U.Castka_Cizi)),0) FROM DOKLADY_Uhrady U WHERE U.ID_Uhrada=P.ID AND U.ID_Uhrada_Typ=@Typ) ORDER BY P.ID", cn)
             cm.Parameters.AddWithValue("@Uhrazeno", CInt(Doklady.UniversalController.StavDokladu.Uhrazeno))

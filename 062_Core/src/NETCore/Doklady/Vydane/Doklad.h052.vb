@@ -211,7 +211,8 @@ Partial Public Class Doklad
 
     ''' <summary>
     ''' Pouzije dalsi cislo rady druhu dokladu ID (zalohova faktura, paragon, dobropis, jinak faktura;
-    ''' doklad v cizi mene zahranicni radu) na stredisku relace Session a vrati ho.
+    ''' doklad v cizi mene zahranicni radu) na stredisku relace Session, zapise z nej variabilni symbol
+    ''' dokladu ID (jako 052 Doklad_PohledavkaMimoIS) a vrati ho.
     ''' </summary>
     Private Shared Function NoveCislo(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer) As String
         Dim Cizi As Boolean = JeZahranicni(ID)
@@ -222,7 +223,9 @@ Partial Public Class Doklad
             Case Enums.Druhy.Dobropis : Rada = If(Cizi, Rady.VD_Dobropis_Zahranicni, Rady.VD_Dobropis)
             Case Else : Rada = If(Cizi, Rady.VD_Faktura_Zahranicni, Rady.VD_Faktura)
         End Select
-        Return DocumentSeries.Series.GetFinalSeries(Session, CType(Rada, DocumentSeries.Enums.DocumentType)).Number
+        Dim Cislo As String = DocumentSeries.Series.GetFinalSeries(Session, CType(Rada, DocumentSeries.Enums.DocumentType)).Number
+        ZapsatSloupec(ID, "VariabilniSymbol", Database.ExtractNumber(Cislo, 10))
+        Return Cislo
     End Function
 
 End Class
