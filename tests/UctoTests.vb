@@ -544,6 +544,50 @@ Public Class UctoTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A P&amp;L line added in 028's definition, account 518000 tied to it in the chart of accounts
+    ''' (UCTO_OSNOVA) and 1 000 entered on it in the journal: this year's P&amp;L lists 1 000 on the line.
+    ''' </summary>
+    <Fact>
+    Public Sub UCTO_OSNOVA_AnAccountTiedToAPAndLLineGivesItsTurnoverToThatLine()
+        Ucty.Add(CInt(Value("INSERT INTO UCTO_Predkontace (Cislo, Nazev, ID_TypUctu) VALUES ('518000', N'Ostatní služby', 2); SELECT SCOPE_IDENTITY()")))
+        Dim Vykaz As Integer = -1
+        Try
+            Using D = Open(New frmVysledovkaDefinice)
+                WithDialog(Of frmVysledovkaDefinicePolozka)(Sub() ClickTool(D, "Nová"),
+                                                            Sub(P)
+                                                                Find(Of Control)(P, "txtRadek").Text = "901"
+                                                                Find(Of Control)(P, "txtNazev").Text = "Služby test"
+                                                                P.ConfirmDialog()
+                                                            End Sub)
+            End Using
+            Using F = Open(New Core.NETCore.Accounting.GUI.FrmUctoPredkontaceEditor)
+                Rows(F.Grd).Single(Function(x) CInt(x.Cells("ID").Value) = Ucty.Last).Selected = True
+                WithDialog(Of Core.EditorZaznamu)(AddressOf F.Upravit, Sub(Dlg)
+                                                                         Dim Cbo = Find(Of ComboBox)(Dlg, "IDRadek_Vysledovka")
+                                                                         Cbo.SelectedIndex = Cbo.FindStringExact("901 Služby test")
+                                                                         Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                                                                     End Sub)
+            End Using
+            Using F = Open(New FrmDenikUcetnichOperaci)
+                WithDialog(Sub() ClickTool(F, "Nová"), Zapis(Now.Date, "518000", "311901", 1000D, "Služby"))
+            End Using
+            Using F = Open(New FrmVykazy)
+                Klik(Find(Of Control)(F, "NButton1"))
+                Using V = Application.OpenForms.OfType(Of frmVysledovka).Last
+                    Klik(Find(Of Control)(V, "btnVytvorit"))
+                    Cekej(Function() Find(Of Control)(V, "lblImportInfo").Text = "Hotovo.")
+                    Vykaz = CInt(Value("SELECT max(ID) FROM UCTO_VYKAZ_Vysledovka"))
+                    Dim Radek = Rows(Find(Of UltraGrid)(V, "Grd")).Single(Function(x) x.Cells("Nazev").Value & "" = "Služby test")
+                    Assert.Equal(1000D, CDec(Radek.Cells("Hodnota_Sledovana").Value))
+                End Using
+            End Using
+        Finally
+            Value("DELETE FROM UCTO_VYKAZ_Vysledovka_Polozky WHERE ID_Vysledovka=@ID; DELETE FROM UCTO_VYKAZ_Vysledovka WHERE ID=@ID", Vykaz)
+            Value("DELETE FROM UCTO_SBL_Vysledovka WHERE Radek=901")
+        End Try
+    End Sub
+
     ''' <summary>A new statement of this month made in window F through its tool "Nová"; returns its ID.</summary>
     Private Shared Function NoveHlaseni(F As frmKontrolniHlaseni) As Integer
         ' No manual totals of section C: the editors stand at 0 (the stand-in's editor starts empty).
