@@ -6,6 +6,8 @@ cd "$(dirname "$0")/.."
 need=()
 command -v mono >/dev/null 2>&1 || need+=(mono-devel)
 command -v xvfb-run >/dev/null 2>&1 || need+=(xvfb xauth)
+# Core's ctlDataSource reads Access files through mdbtools (mdb-tables, mdb-export).
+command -v mdb-export >/dev/null 2>&1 || need+=(mdbtools)
 [ -x /usr/lib/postgresql/15/bin/postgres ] || ls /usr/lib/postgresql/*/bin/postgres >/dev/null 2>&1 || need+=(postgresql)
 if [ ${#need[@]} -gt 0 ]; then
   apt-get update -qq

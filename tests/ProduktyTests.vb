@@ -52,14 +52,16 @@ Public Class ProduktyTests
     End Function
 
     ''' <summary>
-    ''' Runs the import form F on the file Radky (first line the header): each combo of Sloupce
-    ''' ("combo:column") is set to the file's column, each check box or option of Zatrhnout checked.
+    ''' Runs the import form F on the file Radky (first line the header), written in the form's own
+    ''' file type: each combo of Sloupce ("combo:column") is set to the file's column, each check box
+    ''' or option of Zatrhnout checked.
     ''' </summary>
     Friend Shared Sub Importovat(F As Form, Radky As String, Sloupce As String(), ParamArray Zatrhnout As String())
-        System.IO.File.WriteAllText(Soubor, Radky, Text.Encoding.UTF8)
         Using F
             F.Show()
-            Find(Of Core.ctlDataSource)(F, "CtlDataSource1").SelectDataFile(Soubor, "", Core.ctlDataSource.ImportType.CSV)
+            Dim Zdroj = Find(Of Core.ctlDataSource)(F, "CtlDataSource1")
+            Zapsat(Radky, Zdroj.ImportFileType)
+            Zdroj.SelectDataFile(Soubor)
             For Each m In Sloupce
                 Dim Combo = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, m.Split(":"c)(0))
                 Combo.SelectedIndex = Combo.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) i.DisplayText = m.Split(":"c)(1))
@@ -70,6 +72,52 @@ Public Class ProduktyTests
             Next
             Find(Of Button)(F, "BtnStart").PerformClick()
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Writes Radky (cells split by ";") to Soubor as the type Typ reads it: a workbook (xlsx), a
+    ''' dBase III table of text fields in code page 852 (a row whose first cell begins with * is a
+    ''' deleted record) or text.
+    ''' </summary>
+    Private Shared Sub Zapsat(Radky As String, Typ As Core.ctlDataSource.ImportType)
+        Dim Bunky = Radky.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(r) r.Split(";"c)).ToList
+        System.IO.File.Delete(Soubor)
+        If Typ = Core.ctlDataSource.ImportType.Excel Then
+            Using Pkg As New OfficeOpenXml.ExcelPackage(New System.IO.FileInfo(Soubor))
+                Dim Ws = Pkg.Workbook.Worksheets.Add("List1")
+                For r = 0 To Bunky.Count - 1
+                    For c = 0 To Bunky(r).Length - 1
+                        If Bunky(r)(c) <> "" Then Ws.Cells(r + 1, c + 1).Value = Bunky(r)(c)
+                    Next
+                Next
+                Pkg.Save()
+            End Using
+        ElseIf Typ = Core.ctlDataSource.ImportType.DBF Then
+            Dim Kod = Text.Encoding.GetEncoding(852), Pole = Bunky(0).Length
+            Dim Hlavicka(31) As Byte
+            Hlavicka(0) = 3 : Hlavicka(29) = &H64
+            BitConverter.GetBytes(Bunky.Count - 1).CopyTo(Hlavicka, 4)
+            BitConverter.GetBytes(CShort(33 + 32 * Pole)).CopyTo(Hlavicka, 8)
+            BitConverter.GetBytes(CShort(1 + 40 * Pole)).CopyTo(Hlavicka, 10)
+            Using W As New System.IO.BinaryWriter(System.IO.File.Create(Soubor))
+                W.Write(Hlavicka)
+                For Each Nazev In Bunky(0)
+                    Dim Popis(31) As Byte
+                    Kod.GetBytes(Nazev).CopyTo(Popis, 0)
+                    Popis(11) = AscW("C"c) : Popis(16) = 40
+                    W.Write(Popis)
+                Next
+                W.Write(CByte(&HD))
+                For Each Radek In Bunky.Skip(1)
+                    W.Write(CByte(AscW(If(Radek(0).StartsWith("*"), "*"c, " "c))))
+                    For Each Hodnota In Radek
+                        W.Write(Kod.GetBytes(Hodnota.TrimStart("*"c).PadRight(40)))
+                    Next
+                Next
+            End Using
+        Else
+            System.IO.File.WriteAllText(Soubor, Radky, Text.Encoding.UTF8)
+        End If
     End Sub
 
     Private Sub Archivace(Radky As String, Archivovat As Boolean)
@@ -116,11 +164,13 @@ Public Class ProduktyTests
 
     <Fact>
     Public Sub ImportStrukturaSkladu_LevelsFoundOrAdded()
-        ' The second row repeats the group and subgroup: only a new assortment and name are added.
-        Importovat(New IxleZa.Produkty.Import_Struktura, "Skupina;Podskupina;Sortiment;Nazev" & vbCrLf & "T022 Sk;T022 Pod;T022 Sort;T022 Nazev" & vbCrLf & "T022 Sk;T022 Pod;T022 Sort2;T022 Nazev2" & vbCrLf,
+        ' The second row repeats the group and subgroup: only a new assortment and name are added. The
+        ' third row has no group and the fourth is a deleted record: neither adds a level.
+        Importovat(New IxleZa.Produkty.Import_Struktura, "Skupina;Podskupina;Sortiment;Nazev" & vbCrLf & "T022 Šk;T022 Pod;T022 Sort;T022 Nazev" & vbCrLf & "T022 Šk;T022 Pod;T022 Sort2;T022 Nazev2" & vbCrLf &
+                   ";T022 Pod3;T022 Sort3;T022 Nazev3" & vbCrLf & "*T022 Sk4;T022 Pod4;T022 Sort4;T022 Nazev4" & vbCrLf,
                    {"cbo_Podskupina:Podskupina", "cbo_Sortiment:Sortiment", "cbo_Nazev:Nazev"})
         Assert.Equal(2, CInt(Value("SELECT COUNT(*) FROM SKLAD_CIS_ProduktoveSkupiny WHERE Nazev LIKE 'T022%'")))
-        Assert.Equal("T022 Sk|T022 Pod|T022 Sort2", CStr(Value("SELECT G.Nazev + '|' + P.Nazev + '|' + S.Nazev FROM SKLAD_CIS_Nazvy N JOIN SKLAD_CIS_Sortimenty S ON S.ID=N.ID_Sortiment " &
+        Assert.Equal("T022 Šk|T022 Pod|T022 Sort2", CStr(Value("SELECT G.Nazev + '|' + P.Nazev + '|' + S.Nazev FROM SKLAD_CIS_Nazvy N JOIN SKLAD_CIS_Sortimenty S ON S.ID=N.ID_Sortiment " &
             "JOIN SKLAD_CIS_ProduktoveSkupiny P ON P.ID=S.ID_Skupina AND P.ID_Level=2 JOIN SKLAD_CIS_ProduktoveSkupiny G ON G.ID=P.ID_Parent AND G.ID_Level=1 WHERE N.Nazev='T022 Nazev2'")))
     End Sub
 
@@ -230,14 +280,17 @@ Public Class ProduktyTests
     Public Sub ImportSkupiny_NewGroupsMadeExistingUpdatedInStructure()
         Dim B = Skupina("T022B", 0)
         Value("UPDATE SKLAD_Produkty SET Nazev_2='Old' WHERE ID=" & B)
-        ' The first row's group is new (its number without spaces); the second's exists and is updated.
+        ' The first row's group is new (its number without spaces); the second's exists and is updated;
+        ' the third has no number and makes no group.
         Importovat(New IxleZa.Produkty.Import_Skupiny, "Cislo;Znacka;TecDoc;Nazev;Sort;Pod;Sk;Nazev2;Pozn" & vbCrLf &
-                   "T022 A;TB022;T022-A1;T022 Nazev;T022 Sort;T022 Pod;T022 Sk;N2;P1" & vbCrLf & "T022B;TB022;T022B1;T022 Nazev;T022 Sort;T022 Pod;T022 Sk;New;P2" & vbCrLf,
+                   "T022 A;TB022;T022-A1;T022 Nazev;T022 Sort;T022 Pod;T022 Sk;N2;P1" & vbCrLf & "T022B;TB022;T022B1;T022 Nazev;T022 Sort;T022 Pod;T022 Sk;New;P2" & vbCrLf &
+                   ";TB022;T022C1;T022 Nazev;T022 Sort;T022 Pod;T022 Sk;N3;P3" & vbCrLf,
                    {"cbo_CisloSkupiny:Cislo", "cbo_Vyrobce:Znacka", "cbo_CisloTecDoc:TecDoc", "cbo_Nazev:Nazev", "cbo_Sortiment:Sort", "cbo_ProduktPodskupina:Pod", "cbo_ProduktSkupina:Sk",
                     "cbo_Nazev2:Nazev2", "cbo_Poznamka:Pozn"}, "optImportovatNazev", "chkImportNazev2", "chkImportPoznamka", "chkImportTecDocKod", "chkAktualizovatKartySkupin")
         Dim Karta = Function(Kde As String) CStr(Value("SELECT P.Nazev_2 + '|' + P.TecDoc_Kod_Pair + '|' + P.Popis + '|' + S.Nazev FROM SKLAD_Produkty P JOIN SKLAD_CIS_ProduktoveSkupiny S ON S.ID=P.ID_Skupina WHERE " & Kde))
         Assert.Equal("N2|T022A1|P1|T022 Sk", Karta("P.Kod_Zbozi='T022A' AND P.TecDoc_BrandName='TB022'"))
         Assert.Equal("New|T022B1|P2|T022 Sk", Karta("P.ID=" & B))
+        Assert.Equal(0, CInt(Value("SELECT COUNT(*) FROM SKLAD_Produkty WHERE TecDoc_Kod_Pair='T022C1'")))
     End Sub
 #Region "Karta produktu"
     ''' <summary>

@@ -47,15 +47,20 @@ Public Class SkladTests
 
     ''' <summary>
     ''' Opens the import form F as the main window's tool does (after its right), reads the file
-    ''' Radky (first line the header), sets each combo of Sloupce ("combo:column") to the file's
-    ''' column, checks the option Volba, picks the supplier if there is one and starts.
+    ''' Radky (first line the header; or an Access file's name, read as the form's type reads it), sets
+    ''' each combo of Sloupce ("combo:column") to the file's column, checks the option Volba, picks
+    ''' the supplier if there is one and starts.
     ''' </summary>
     Private Sub Importovat(Pravo As Integer, F As Form, Radky As String, Sloupce As String(), Volba As String)
         Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(Pravo))
-        System.IO.File.WriteAllText(Soubor, Radky, Text.Encoding.UTF8)
         Using F
             F.Show()
-            Find(Of Core.ctlDataSource)(F, "CtlDataSource1").SelectDataFile(Soubor, "", Core.ctlDataSource.ImportType.CSV)
+            If Radky.EndsWith(".mdb") Then
+                Find(Of Core.ctlDataSource)(F, "CtlDataSource1").SelectDataFile(Radky)
+            Else
+                System.IO.File.WriteAllText(Soubor, Radky, Text.Encoding.UTF8)
+                Find(Of Core.ctlDataSource)(F, "CtlDataSource1").SelectDataFile(Soubor, "", Core.ctlDataSource.ImportType.CSV)
+            End If
             For Each m In Sloupce
                 Dim Combo = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, m.Split(":"c)(0))
                 Combo.SelectedIndex = Combo.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) i.DisplayText = m.Split(":"c)(1))
@@ -68,10 +73,12 @@ Public Class SkladTests
 
     <Fact>
     Public Sub ImportMinMax_GroupsGetMinMaxAndLock()
-        Importovat(366, New IxleZa.Sklad.Import_MinMax, "Skupina;Vyrobce;Min;Max" & vbCrLf & "T008A;TB008;2;5" & vbCrLf & "T008X;TB008;7;9" & vbCrLf,
+        ' The form reads Access files: MinMax.mdb's one table MinMax (Skupina, Vyrobce, Min, Max) has
+        ' the rows T008A, TB008, 2.5, 5 and T008X, TB008, 7, 9.
+        Importovat(366, New IxleZa.Sklad.Import_MinMax, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MinMax.mdb"),
                    {"cbo_CisloSkupiny:Skupina", "cbo_Vyrobce:Vyrobce", "cbo_Minimum:Min", "cbo_Maximum:Max"}, "optNaSkupinu")
         Dim Radek = " FROM SKLAD_Produkty_MinMax WHERE ID_Skupina=@ID AND ID_Sklad=" & IDSklad
-        Assert.Equal(2.0, CDbl(Value("SELECT MJ_Min" & Radek, Skupina)))
+        Assert.Equal(2.5, CDbl(Value("SELECT MJ_Min" & Radek, Skupina)))
         Assert.Equal(5.0, CDbl(Value("SELECT MJ_Max" & Radek, Skupina)))
         Assert.Equal(1, CInt(Value("SELECT HOLDMIN" & Radek, Skupina)))
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Produkty_MinMax WHERE MJ_Min=7")))

@@ -5,7 +5,8 @@ Imports System.Text
 ''' <summary>
 ''' Výběr zdrojového souboru importu. Vybraný soubor načte do tabulky, ohlásí jeho sloupce
 ''' (PopulateColumns) a řádky vydává čtečkou Data (Read, Item). Text a CSV (oddělovač ; , nebo
-''' tabulátor, první řádek jsou názvy sloupců) a XML čte sám; Excel, DBF a Access přes OLE DB.
+''' tabulátor, první řádek jsou názvy sloupců), XML a dBase III čte sám; Excel (xls, xlsx) přes
+''' ExcelDataReader, Access přes mdbtools (mdb-tables, mdb-export).
 ''' </summary>
 Public Class ctlDataSource
     Inherits System.Windows.Forms.UserControl
@@ -168,8 +169,12 @@ Public Class ctlDataSource
                 ds.ReadXml(FileName)
                 If TableName <> "" AndAlso ds.Tables.Contains(TableName) Then Return ds.Tables(TableName)
                 Return ds.Tables(0)
-            Case ImportType.Excel, ImportType.DBF, ImportType.Access
-                Return ReadOleDb(FileName, TableName)
+            Case ImportType.Excel
+                Return ReadExcel(FileName, TableName)
+            Case ImportType.DBF
+                Return ReadDbf(FileName)
+            Case ImportType.Access
+                Return ReadAccess(FileName, TableName)
             Case Else
                 Return ReadText(FileName)
         End Select
@@ -229,27 +234,179 @@ Public Class ctlDataSource
         Return Result
     End Function
 
-    Private Function ReadOleDb(ByVal FileName As String, ByVal TableName As String) As DataTable
-        Dim ConnStr As String
-        Dim Qry As String
-        Select Case BaseType()
-            Case ImportType.Excel
-                ConnStr = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & FileName & ";Extended Properties=""Excel 12.0;HDR=YES;IMEX=1"""
-                Qry = "SELECT * FROM [" & IIf(TableName = "", "List1", TableName).ToString.TrimEnd("$"c) & "$]"
-            Case ImportType.DBF
-                ConnStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.GetDirectoryName(FileName) & ";Extended Properties=dBASE IV"
-                Qry = "SELECT * FROM [" & Path.GetFileNameWithoutExtension(FileName) & "]"
-            Case Else
-                ConnStr = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & FileName
-                Qry = "SELECT * FROM [" & TableName & "]"
-        End Select
+    ''' <summary>
+    ''' List sešitu (xls, xlsx), který volající jmenuje, jinak první. První neprázdný řádek jsou názvy
+    ''' sloupců (prázdný je F a pořadí sloupce, opakovaný dostane číslo); prázdné řádky vynechá.
+    ''' </summary>
+    Private Shared Function ReadExcel(ByVal FileName As String, ByVal TableName As String) As DataTable
         Dim Result As New DataTable("Data")
-        Using Conn As New OleDb.OleDbConnection(ConnStr)
-            Using Adapter As New OleDb.OleDbDataAdapter(Qry, Conn)
-                Adapter.Fill(Result)
+        Using Stream As FileStream = System.IO.File.Open(FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            Using Reader As ExcelDataReader.IExcelDataReader = ExcelDataReader.ExcelReaderFactory.CreateReader(Stream)
+                Dim List As String = TableName.TrimEnd("$"c)
+                Do While List <> "" AndAlso Not String.Equals(Reader.Name, List, StringComparison.OrdinalIgnoreCase)
+                    If Not Reader.NextResult Then Throw New ArgumentException("List " & List & " v souboru " & FileName & " není.")
+                Loop
+                Dim Values As Object() = Nothing
+                Do While Values Is Nothing AndAlso Reader.Read
+                    Values = ExcelRow(Reader, Reader.FieldCount)
+                Loop
+                If Values Is Nothing Then Return Result
+                For i As Integer = 0 To Values.Length - 1
+                    Dim ColName As String = Trim(Convert.ToString(Values(i)))
+                    If ColName = "" Then ColName = "F" & (i + 1)
+                    Dim Name As String = ColName
+                    Dim n As Integer = 0
+                    Do While Result.Columns.Contains(Name)
+                        n += 1
+                        Name = ColName & n
+                    Loop
+                    Result.Columns.Add(Name, GetType(Object))
+                Next
+                Do While Reader.Read
+                    Values = ExcelRow(Reader, Result.Columns.Count)
+                    If Values IsNot Nothing Then Result.Rows.Add(Values)
+                Loop
             End Using
         End Using
         Return Result
+    End Function
+
+    ''' <summary>Hodnoty řádku listu (chybějící jsou DBNull), nebo Nothing, je-li řádek prázdný.</summary>
+    Private Shared Function ExcelRow(ByVal Reader As ExcelDataReader.IExcelDataReader, ByVal Count As Integer) As Object()
+        Dim Values(Count - 1) As Object
+        Dim Empty As Boolean = True
+        For i As Integer = 0 To Count - 1
+            Values(i) = If(i < Reader.FieldCount, Reader.GetValue(i), Nothing)
+            If Values(i) Is Nothing Then Values(i) = DBNull.Value
+            If Trim(Convert.ToString(Values(i))) <> "" Then Empty = False
+        Next
+        Return If(Empty, Nothing, Values)
+    End Function
+
+    ''' <summary>
+    ''' Tabulka dBase III (.dbf): hlavička, popisy polí a věty; smazané věty (*) vynechá. Pole C je
+    ''' text, N a F číslo, D datum, L logická hodnota, ostatní text. Kódování určí jazykový ovladač
+    ''' v hlavičce; bez něj (0) kódová stránka OEM 852, jak soubory četl ovladač dBase v české Windows.
+    ''' </summary>
+    Private Shared Function ReadDbf(ByVal FileName As String) As DataTable
+        Dim B As Byte() = System.IO.File.ReadAllBytes(FileName)
+        Dim Count As Integer = BitConverter.ToInt32(B, 4)
+        Dim HeaderLength As Integer = BitConverter.ToUInt16(B, 8), RecordLength As Integer = BitConverter.ToUInt16(B, 10)
+        Dim Code As Encoding
+        Select Case B(29)
+            Case &H1 : Code = Encoding.GetEncoding(437)
+            Case &H2 : Code = Encoding.GetEncoding(850)
+            Case &H3, &H57, &H58, &H59 : Code = Encoding.GetEncoding(1252)
+            Case &H65 : Code = Encoding.GetEncoding(866)
+            Case &HC8 : Code = Encoding.GetEncoding(1250)
+            Case &HC9 : Code = Encoding.GetEncoding(1251)
+            Case Else : Code = Encoding.GetEncoding(852)
+        End Select
+        Dim Result As New DataTable("Data")
+        Dim Types As New List(Of Char), Lengths As New List(Of Integer)
+        Dim p As Integer = 32
+        Do While p + 32 <= HeaderLength AndAlso B(p) <> &HD
+            Dim Typ As Char = Char.ToUpper(ChrW(B(p + 11)))
+            Dim ColType As Type = GetType(String)
+            Select Case Typ
+                Case "N"c, "F"c : ColType = GetType(Double)
+                Case "D"c : ColType = GetType(Date)
+                Case "L"c : ColType = GetType(Boolean)
+            End Select
+            Result.Columns.Add(Code.GetString(B, p, 11).Split(ChrW(0))(0).Trim, ColType)
+            Types.Add(Typ)
+            Lengths.Add(B(p + 16))
+            p += 32
+        Loop
+        For r As Integer = 0 To Count - 1
+            Dim z As Integer = HeaderLength + r * RecordLength
+            If z + RecordLength > B.Length Then Exit For
+            If B(z) = AscW("*"c) Then Continue For
+            Dim Row As DataRow = Result.NewRow
+            z += 1
+            For c As Integer = 0 To Types.Count - 1
+                Dim Text As String = Code.GetString(B, z, Lengths(c)).Trim
+                z += Lengths(c)
+                Dim d As Double, Datum As Date
+                Select Case Types(c)
+                    Case "N"c, "F"c
+                        If Double.TryParse(Text, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, d) Then Row(c) = d
+                    Case "D"c
+                        If Date.TryParseExact(Text, "yyyyMMdd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, Datum) Then Row(c) = Datum
+                    Case "L"c
+                        If Text <> "" AndAlso "TtYyFfNn".Contains(Text(0)) Then Row(c) = "TtYy".Contains(Text(0))
+                    Case Else
+                        Row(c) = Text
+                End Select
+            Next
+            Result.Rows.Add(Row)
+        Next
+        Return Result
+    End Function
+
+    ''' <summary>
+    ''' Tabulka databáze Access, kterou volající jmenuje, jinak první, přes mdb-tables a mdb-export
+    ''' (mdbtools). Text přijde v uvozovkách, čísla bez nich; prázdné pole bez uvozovek je NULL.
+    ''' </summary>
+    Private Shared Function ReadAccess(ByVal FileName As String, ByVal TableName As String) As DataTable
+        If TableName = "" Then TableName = MdbTools("mdb-tables", "-1", FileName).Split(ControlChars.Lf)(0).Trim
+        Dim Text As String = MdbTools("mdb-export", "-D", "%Y-%m-%d %H:%M:%S", "-T", "%Y-%m-%d %H:%M:%S", FileName, TableName).TrimEnd(ControlChars.Cr, ControlChars.Lf)
+        Dim Result As New DataTable("Data")
+        Dim Values As New List(Of Object), Field As New StringBuilder
+        Dim Quoted As Boolean = False, InQuotes As Boolean = False
+        For i As Integer = 0 To Text.Length
+            Dim ch As Char = If(i < Text.Length, Text(i), ControlChars.Lf)
+            If InQuotes Then
+                If ch <> """"c Then
+                    Field.Append(ch)
+                ElseIf i + 1 < Text.Length AndAlso Text(i + 1) = """"c Then
+                    Field.Append(ch) : i += 1
+                Else
+                    InQuotes = False
+                End If
+            ElseIf ch = """"c Then
+                InQuotes = True : Quoted = True
+            ElseIf ch = ","c OrElse ch = ControlChars.Lf Then
+                Dim d As Double
+                If Quoted OrElse Result.Columns.Count = 0 Then
+                    Values.Add(Field.ToString)
+                ElseIf Field.Length = 0 Then
+                    Values.Add(DBNull.Value)
+                ElseIf Double.TryParse(Field.ToString, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, d) Then
+                    Values.Add(d)
+                Else
+                    Values.Add(Field.ToString)
+                End If
+                Field.Clear() : Quoted = False
+                If ch = ControlChars.Lf AndAlso Result.Columns.Count = 0 Then
+                    For Each Name As String In Values
+                        Result.Columns.Add(Name, GetType(Object))
+                    Next
+                    Values.Clear()
+                ElseIf ch = ControlChars.Lf Then
+                    Result.Rows.Add(Values.ToArray)
+                    Values.Clear()
+                End If
+            ElseIf ch <> ControlChars.Cr Then
+                Field.Append(ch)
+            End If
+        Next
+        Return Result
+    End Function
+
+    ''' <summary>Spustí program mdbtools a vrátí jeho výstup (UTF-8, čísla s desetinnou tečkou).</summary>
+    Private Shared Function MdbTools(ByVal Program As String, ByVal ParamArray Args As String()) As String
+        Dim Info As New ProcessStartInfo(Program, String.Join(" ", Args.Select(Function(a) """" & a.Replace("""", "\""") & """"))) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .StandardOutputEncoding = New UTF8Encoding(False)}
+        Info.EnvironmentVariables("LC_ALL") = "C.UTF-8"
+        Info.EnvironmentVariables("MDB_ICONV") = "UTF-8"
+        Using P As Process = Process.Start(Info)
+            Dim Errors As Threading.Tasks.Task(Of String) = P.StandardError.ReadToEndAsync
+            Dim Output As String = P.StandardOutput.ReadToEnd
+            P.WaitForExit()
+            If P.ExitCode <> 0 Then Throw New IOException(Program & ": " & Errors.Result.Trim)
+            Return Output
+        End Using
     End Function
 #End Region
 
