@@ -27,7 +27,7 @@ GO
 -- hiding when out of stock and short name in the shop.
 -- (ID_Mena is added in 53_partneri.sql.)
 ALTER TABLE SYSTEM_KONTAKTY ADD
-    JeDodavatel_Priorita int NULL,
+    JeDodavatel_Priorita int NULL DEFAULT 0,
     JeDodavatel_SkrytKdyzNeni_Eshop int NULL,
     JeDodavatel_ZkratkaEshop nvarchar(20) NULL
 GO

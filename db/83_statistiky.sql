@@ -35,5 +35,17 @@ GO
 ALTER TABLE SKLAD_Karty ADD FIFO_Hodnota float NULL
 GO
 
+-- A card's value is its stock at its FIFO price, whatever movement changed either of them.
+CREATE TRIGGER TR_SKLAD_Karty_Hodnota ON SKLAD_Karty AFTER UPDATE AS
+BEGIN
+    SET NOCOUNT ON
+    IF EXISTS (SELECT ID FROM inserted WHERE FIFO_Hodnota IS NULL OR FIFO_Hodnota <> isnull(MJ_FIFO, 0) * isnull(FIFO_Cena, 0))
+    BEGIN
+        UPDATE K SET FIFO_Hodnota = isnull(K.MJ_FIFO, 0) * isnull(K.FIFO_Cena, 0)
+        FROM SKLAD_Karty K JOIN inserted I ON I.ID = K.ID
+    END
+END
+GO
+
 ALTER TABLE DOKLADY_Prijemky ADD Je_Storno int NULL
 GO

@@ -47,6 +47,13 @@ GO
 UPDATE DOKLADY_CIS_Druhy SET Zobrazit=1, Je_Danovy=1 WHERE ID IN (1, 8)
 GO
 
+-- The received advance invoice as 009 Doklad_Zaloha saves it (038 Doklady.Enums.Druhy.Faktura_Zalohova),
+-- by which its list (PRIJATE_ZALOHY_SEZNAM) names its rows.
+SET IDENTITY_INSERT DOKLADY_CIS_Druhy ON
+INSERT INTO DOKLADY_CIS_Druhy (ID, Zkratka, Nazev) VALUES (14, N'ZFP', N'Přijatá zálohová faktura')
+SET IDENTITY_INSERT DOKLADY_CIS_Druhy OFF
+GO
+
 -- The received invoice's tax type; fixed exchange rates by period (day D, month M, quarter Q,
 -- year R) that a new received document reads its rate from.
 ALTER TABLE DOKLADY ADD ID_TypDanovy int NULL, ID_Objednatel int NULL, Vyrizuje nvarchar(50) NULL, Je_Dodano int NULL, Je_Dodano_Datum datetime NULL,

@@ -59,9 +59,10 @@ Public Class PartneriTests
         End Using
     End Function
 
-    Private Shared Function NewPartner(Nazev As String, Optional Dodavatel As Integer = 0, Optional Priorita As Integer = 0) As Integer
-        Return CInt(Sql("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Stat, Je_Provozovna, JeOdberatel, JeDodavatel, JeDodavatel_Priorita) VALUES (@P0, @P1, 0, 1, @P2, @P3); SELECT SCOPE_IDENTITY()",
-                            Nazev, Core.NETCore.WorldRegions.Country.CountryID, Dodavatel, Priorita))
+    ''' <summary>A partner as its card makes it, with no supplier priority set.</summary>
+    Private Shared Function NewPartner(Nazev As String, Optional Dodavatel As Integer = 0) As Integer
+        Return CInt(Sql("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Stat, Je_Provozovna, JeOdberatel, JeDodavatel) VALUES (@P0, @P1, 0, 1, @P2); SELECT SCOPE_IDENTITY()",
+                            Nazev, Core.NETCore.WorldRegions.Country.CountryID, Dodavatel))
     End Function
 
     Private Shared Function Toolbar(Owner As Object, Name As String) As Ixleza.Controls.IToolbar
@@ -532,6 +533,35 @@ Public Class PartneriTests
         Assert.Equal(90, CDbl(R.Cells("BodyDispozice").Value))
     End Sub
 
+    ''' <summary>Picks partner P in the partner list d (UI_Seznam) with OK.</summary>
+    Private Shared Sub Vybrat(d As Form, P As Integer)
+        Dim g = Find(Of Core.IxleZaGrid)(d, "Grd")
+        Dim Pick = Rows(g, "ID", P).Single
+        g.Selected.Rows.Clear()
+        Pick.Selected = True
+        Find(Of Button)(d, "BtnOK").PerformClick()
+    End Sub
+
+    ''' <summary>A new licence saves with no report picked: its three report lists hold the global setting (-1).</summary>
+    <Fact>
+    Public Sub Licence_ANewLicenceIsSaved()
+        Dim P = NewPartner("Test 046 Ložiska")
+        Using F As New frmLicenceManager
+            F.Show()
+            Application.DoEvents()
+            Dialogs(Sub() ClickTool(Toolbar(F, "UltraToolbarsManager1"), "Add"),
+                    Sub(d)
+                        If TypeOf d Is UI_Seznam Then
+                            Vybrat(d, P)
+                        Else
+                            Find(Of Control)(d, "txtLicenceName").Text = "Servis ložisek 2027"
+                            CType(d, frmLicence).ConfirmDialog()
+                        End If
+                    End Sub)
+        End Using
+        Assert.Equal("Servis ložisek 2027|-1|-1|-1", Sql("SELECT Popis + '|' + convert(nvarchar(10), LIC_AutoPrintIDReport1) + '|' + convert(nvarchar(10), LIC_AutoPrintIDReport2) + '|' + convert(nvarchar(10), LIC_AutoSendEmailIDReport) FROM GLOBAL_Tasks WHERE LIC_IDPartner=@P0", P) & "")
+    End Sub
+
     <Fact>
     Public Sub CRM_MeetingAddedAndListed()
         Dim P = NewPartner("Test 046 CRM")
@@ -544,11 +574,7 @@ Public Class PartneriTests
                     Sub(d)
                         If TypeOf d Is UI_Seznam Then
                             ' The partner is picked from the list first.
-                            Dim g = Find(Of Core.IxleZaGrid)(d, "Grd")
-                            Dim Pick = Rows(g, "ID", P).Single
-                            g.Selected.Rows.Clear()
-                            Pick.Selected = True
-                            Find(Of Button)(d, "BtnOK").PerformClick()
+                            Vybrat(d, P)
                         ElseIf TypeOf d Is Karta_CRM Then
                             Dim Combo = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(d, "typkontaktu")
                             Combo.SelectedIndex = Combo.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(i) Val(i.DataValue & "") = Typ)
@@ -570,18 +596,18 @@ Public Class PartneriTests
 
     <Fact>
     Public Sub PrioritaDodavatelu_SupplierMovedToTheTopIsSaved()
-        Dim A = NewPartner("Test 046 Dodavatel A", 1, 2)
-        Dim B = NewPartner("Test 046 Dodavatel B", 1, 1)
+        ' Neither supplier has a priority set: ToStart is their first move.
+        Dim A = NewPartner("Test 046 Dodavatel A", 1)
+        Dim B = NewPartner("Test 046 Dodavatel B", 1)
         Using F As New FrmNastaveniPriorityDodavatele
             F.Show()
             Application.DoEvents()
             Dim Ctl = Find(Of Dodavatele_Priorita)(F, "Dodavatele_Priorita1")
             Dim Grd = Find(Of UltraGrid)(Ctl, "Grd")
             Dim Order = Function() Grd.Rows.Cast(Of UltraGridRow).Select(Function(r) CInt(r.Cells("ID").Value)).Where(Function(i) i = A OrElse i = B).ToList
-            Assert.Equal({A, B}, Order())
             Grd.Selected.Rows.Clear()
             Rows(Grd, "ID", B).Single.Selected = True
-            ClickTool(Toolbar(Ctl, "UltraToolbarsManager1"), "ToStart")
+            Assert.Empty(ErrorBoxes(Sub() ClickTool(Toolbar(Ctl, "UltraToolbarsManager1"), "ToStart")))
             Assert.Equal({B, A}, Order())
             Assert.Equal(Grd.Rows.Count + 1, CInt(Sql("SELECT JeDodavatel_Priorita FROM SYSTEM_Kontakty WHERE ID=@P0", B)))
         End Using

@@ -107,6 +107,28 @@ Public Class PrijemTests
         End Using
     End Sub
 
+    ''' <summary>The list's Edit opens a received advance (kind 14, as Doklad_Zaloha saves it) in the advance form.</summary>
+    <Fact>
+    Public Sub PRIJATE_ZALOHY_SEZNAM_EditOpensTheAdvance()
+        Dim ID = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, ID_Stredisko, Cislo_Dokladu, Datum, Datum_Vytvoreni, Castka) VALUES (1, 14, @ID, 1, N'ZP-2026-0011', getdate(), getdate(), 1210) SELECT SCOPE_IDENTITY()", IDDodavatel))
+        If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(199) Then Return
+        Using F As New frmList_ZalohoveFaktury
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Seznam_Doklady_Zalohy)(F, "Seznam_Doklady_Zalohy1")
+            Dim Grd = Find(Of UltraGrid)(Seznam, "Grd")
+            Grd.Selected.Rows.Clear()
+            Grd.Rows.Cast(Of UltraGridRow).Single(Function(x) CInt(x.Cells("ID").Value) = ID).Selected = True
+            Dim Cislo As String = Nothing
+            Dialogy(Sub() Nastroj(Seznam, "Edit"),
+                    Sub(Dlg)
+                        Cislo = CType(Dlg, Doklad_Zaloha).TxtCisloDokladu.Text
+                        Dlg.DialogResult = DialogResult.Cancel
+                    End Sub)
+            Assert.Equal("ZP-2026-0011", Cislo)
+        End Using
+    End Sub
+
     ''' <summary>Opens the quick receipt of product 1 as PCLPrijemky.FastInventaryAdd does, with Krok in it.</summary>
     Private Function RychlyPrijem(Krok As Action(Of Form), ParamArray Dalsi() As Action(Of Form)) As List(Of String)
         Return Dialogy(Sub()

@@ -103,6 +103,20 @@ Public Class StatistikyTests
     End Sub
 
     <Fact>
+    Public Sub HodnotaSkladu_PoPrijmu()
+        ' A receipt of 5 at 90 (Core's Warehouse.Prijemka) on an empty card of another warehouse gives it the value 450.
+        Dim S43 = Insert("PROVOZOVNY_CIS_Sklady", "INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Provozovna, ID_Stredisko, ID_Level, Number, Name, Popis, Archivace) VALUES (1, 1, 1, N'S43', N'Příjem 041', N'', 0)")
+        Dim K = Insert("SKLAD_Karty", "INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (" & S43 & ", " & Produkt & ", 0, 0)")
+        Dim ID = Core.NETCore.Warehouse.Prijemka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Partner, -1, Core.NETCore.Warehouse.Enums.DruhPrijmu.BeznyPrijem, Date.Today)
+        Made.Insert(0, "DELETE FROM DOKLADY_Prijemky WHERE ID=" & ID)
+        Made.Insert(0, "DELETE FROM DOKLADY_Polozky WHERE ID_Prijemka=" & ID)
+        Core.NETCore.Warehouse.Prijemka.CreateItem(ID, Produkt, K, 1, 5, "", 90, 90, 0)
+        Dim f As New IxleZa.Statistiky.FrmHodnotaSkladu
+        f.Show()
+        Assert.Equal(450.0, CDbl(Radek(Find(Of UltraGrid)(f, "IxleZaGrid1"), "Nazev", "[S43] - Příjem 041").Cells("Hodnota").Value))
+    End Sub
+
+    <Fact>
     Public Sub Inventarizace()
         ' INVENTARIZACE: 10 received less 4 issued at 5 leave 6 pieces worth 30 on the card; a
         ' cancelled receipt does not count.

@@ -330,6 +330,37 @@ Public Class UctoTests
         End Try
     End Sub
 
+    ''' <summary>An unsent report (no sender yet) opens from the list with its items and an empty sender.</summary>
+    <Fact>
+    Public Sub Intrastat_AnUnsentReportOpensWithItsItems()
+        Dim ID = CInt(Value("INSERT INTO INTRASTAT_Report (Rok, Mesic, IDTyp, SestavenoDatum, SestavenoIDUzivatel) VALUES (2026, 11, 1, getdate(), 1); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("INSERT INTO INTRASTAT_Report_Items (IDReport, ProductWeight, TotalValue) VALUES (@ID, 2.5, 1000)", ID)
+            Using F = Open(New FLIntrastat)
+                Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
+                Grd.Selected.Rows.Clear()
+                Rows(Grd).Single(Function(x) CInt(x.Cells("ID").Value) = ID).Selected = True
+                Application.DoEvents()
+                Dim Polozky As Integer = 0, Odeslano As String = Nothing
+                WithDialog(Of FDIntrastatReport)(Sub() ClickTool(F, "Otevřít"),
+                                                 Sub(Dlg)
+                                                     Dim Items = Find(Of UltraGrid)(Find(Of Control)(Dlg, "CtlIntrastatReportItems1"), "IxleZaGrid1")
+                                                     Dim Till = Now.AddSeconds(10)
+                                                     Do While Items.Rows.Count = 0 AndAlso Now < Till
+                                                         Application.DoEvents()
+                                                     Loop
+                                                     Polozky = Items.Rows.Count
+                                                     Odeslano = Find(Of Control)(Dlg, "lblOdeslano").Text
+                                                     Dlg.Close()
+                                                 End Sub)
+                Assert.Equal(1, Polozky)
+                Assert.Equal(" - ", Odeslano)
+            End Using
+        Finally
+            Value("DELETE FROM INTRASTAT_Report_Items WHERE IDReport=@ID; DELETE FROM INTRASTAT_Report WHERE ID=@ID", ID)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Intrastat_AReportCreatedForAMonthIsListedWithItsItemsAndDeleted()
         Try

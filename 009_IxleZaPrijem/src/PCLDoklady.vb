@@ -89,7 +89,7 @@ Public Class PCLDoklady
                         Case Prijate.Enums.OpenType.BeginImport_CarKod
                             CType(frm, DodaciList).AX_Prijem_Polozky1.BeginImport_CarKod()
                     End Select
-                Case Vydane.Enums.Druhy.FakturaZalohova
+                Case Vydane.Enums.Druhy.FakturaZalohova, Core.Shared.Doklady.Enums.Druhy.Faktura_Zalohova
                     frm = New Doklad_Zaloha(ID)
                 Case Vydane.Enums.Druhy.FakturaBezneUhrazena, _
                      Vydane.Enums.Druhy.FakturaDobropis, Vydane.Enums.Druhy.FakturaBezneXDenSplatnost

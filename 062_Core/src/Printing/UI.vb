@@ -11,7 +11,7 @@ Public Module UI
     ''' <summary>
     ''' Naplni seznam tiskopisy skupiny ID_Skupina z PRINT_Report (po SortIndex). AddGlobal prida
     ''' na zacatek polozku -1 &lt;Globální nastavení&gt;. Vybere tiskopis Selected; kdyz neni v
-    ''' seznamu, vybere se s SelectFirst prvni polozka.
+    ''' seznamu, vybere se s SelectFirst nebo AddGlobal prvni polozka.
     ''' </summary>
     Public Sub GetList_AvailableDocs(ByVal ID_Skupina As Integer, ByVal Combo As UltraComboEditor, Optional ByVal Selected As Integer = -1, Optional ByVal AddGlobal As Boolean = False, Optional ByVal SelectFirst As Boolean = True)
         Combo.Items.Clear()
@@ -26,7 +26,7 @@ Public Module UI
         Finally
             Global.Core.NETCore.Database.Close(rd, cm)
         End Try
-        SelectByValue(Combo, Selected, SelectFirst)
+        SelectByValue(Combo, Selected, SelectFirst OrElse AddGlobal)
     End Sub
 
     ''' <summary>

@@ -6,10 +6,12 @@ Public Class User
 
 #Region "Jmeno"
     ''' <summary>
-    ''' Jmeno osoby (prijmeni a jmeno, v_UZIVATELE_Seznam.Uzivatel); NotFound, kdyz osoba neni.
+    ''' Jmeno osoby (prijmeni a jmeno, v_UZIVATELE_Seznam.Uzivatel); NotFound, kdyz osoba neni
+    ''' (i pro NULL, napr. neodeslane hlaseni Intrastat 028).
     ''' </summary>
-    Public Shared Function JmenoUzivatele(ByVal IDUser As Integer, Optional ByVal NotFound As String = "") As String
-        Dim v As Object = Database.Scalar("SELECT Uzivatel FROM v_UZIVATELE_Seznam WHERE ID=@ID", "@ID", IDUser)
+    Public Shared Function JmenoUzivatele(ByVal IDUser As Object, Optional ByVal NotFound As String = "") As String
+        If IsDBNull(IDUser) Then Return NotFound
+        Dim v As Object = Database.Scalar("SELECT Uzivatel FROM v_UZIVATELE_Seznam WHERE ID=@ID", "@ID", CInt(IDUser))
         If v Is Nothing OrElse IsDBNull(v) Then Return NotFound
         Return CStr(v)
     End Function
