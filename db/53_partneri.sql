@@ -362,7 +362,6 @@ CREATE TABLE GLOBAL_CenoveHladiny (
     Nazev nvarchar(100) NULL,
     Rabat_Procenta float NULL,
     Marze_Procenta float NULL,
-    SlevaProcenta float NULL,
     Referencni int NULL
 )
 GO

@@ -52,7 +52,7 @@ CREATE TABLE UZIVATELE_Kontakty (
     ObsahKontaktu nvarchar(255) NULL,
     ObsahKontaktu_Unicode nvarchar(255) NULL,
     Popis nvarchar(255) NULL,
-    Je_Hlavni int NULL
+    Je_Hlavni int NOT NULL DEFAULT 0
 )
 GO
 

@@ -141,7 +141,8 @@ FROM (VALUES
     (29, N'Inventura', 'INVENTURA'),
     (1002, N'Inventura podle šablony', 'INVENTURA'),
     (49, N'Rozdíly inventury', 'INVENTURA'),
-    (501, N'Návrh mezd', 'MZDY_Navrhy')
+    (501, N'Přehled složek mzdy', 'MZDY_Navrhy_Polozky'),
+    (502, N'Návrh mezd', 'MZDY_Navrhy')
 ) AS T (Skupina, Nazev, Tabulka)
 GO
 -- The default stock label of the items' label tools and the product card (Core Produkty.Print.

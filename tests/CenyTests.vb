@@ -140,6 +140,30 @@ Public Class CenyTests
         End Try
     End Sub
 
+    ''' <summary>A level saved in the price levels' editor gives its customer its discount: 150 less 10 %.</summary>
+    <Fact>
+    Public Sub PriceMgm_ACustomersPriceTakesTheDiscountOfALevelSavedInItsEditor()
+        Dim Zakaznik = 0
+        Try
+            Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
+                Dialogs(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(F, "btnPriceLevels"), {EventArgs.Empty}),
+                        Sub(Dlg)
+                            CType(Find(Of ToolStrip)(Dlg, "Nastroje").Items("BtnNovy"), ToolStripButton).PerformClick()
+                            Dlg.Close()
+                        End Sub,
+                        Sub(Dlg)
+                            Find(Of TextBox)(Dlg, "Nazev").Text = "VIP CT"
+                            Find(Of TextBox)(Dlg, "Rabat_Procenta").Text = "10"
+                            Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                        End Sub)
+            End Using
+            Zakaznik = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, CenovaSkupina) SELECT N'VIP zákazník CT', ID FROM GLOBAL_CenoveHladiny WHERE Nazev=N'VIP CT'; SELECT SCOPE_IDENTITY()"))
+            Assert.Equal(135.0, Core.Shared.NETCore.Ceny.Prodejni.Zakaznika.Cena(Zakaznik, -1, Produkt, False).CenaProdejni, 2)
+        Finally
+            Value("DELETE SYSTEM_Kontakty WHERE ID=@ID; DELETE GLOBAL_CenoveHladiny WHERE Nazev=N'VIP CT'", Zakaznik)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PriceMgm_ReferencePriceRuleIsSavedWithItsSuppliersInOrder()
         Try

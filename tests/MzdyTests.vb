@@ -262,6 +262,22 @@ Public Class MzdyTests
         End Using
     End Sub
 
+    ''' <summary>The proposal's print (TiskSeznamu) lists its own form, the pay slips' print (all overviews) theirs.</summary>
+    <Fact>
+    Public Sub MZDY_NAVRH_PrintDialogsListTheirForms()
+        Using F As New frmNavrhMezd
+            F.Show()
+            Application.DoEvents()
+            Dim Bar = DirectCast(GetType(frmNavrhMezd).GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+            For Each Tisk In {New With {.Key = "TiskSeznamu", .Form = "Návrh mezd"}, New With {.Key = "TiskPrehledyVsechny", .Form = "Přehled složek mzdy"}}
+                GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Tisk.Key)})
+                Using D = Application.OpenForms.Cast(Of Form).Last(Function(x) x.Name.StartsWith("frmTisk_"))
+                    Assert.Equal(Tisk.Form, Find(Of UltraComboEditor)(D, "CboDokument").SelectedItem.DisplayText)
+                End Using
+            Next
+        End Using
+    End Sub
+
     ''' <summary>A locked proposal is neither made again nor deleted; each attempt says so.</summary>
     <Fact>
     Public Sub MZDY_NAVRH_ALockedProposalStays()

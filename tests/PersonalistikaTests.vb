@@ -187,18 +187,13 @@ Public Class PersonalistikaTests
             Application.DoEvents()
             Dim Kontakty = Find(Of Control)(Karta, "AX_Kontakt1")
             For Each Kontakt In {New With {.Typ = 423, .Text = "777 123 456"}, New With {.Typ = 424, .Text = "eva.mala@firma.cz"}}
-                Using Tick As New Timer With {.Interval = 100}
-                    AddHandler Tick.Tick, Sub()
-                                              Dim Dlg = Application.OpenForms.OfType(Of Zamestnanci.frm_Kontakt_Edit).FirstOrDefault(Function(d) d.Visible)
-                                              If Dlg Is Nothing Then Return
-                                              Tick.Stop()
-                                              Find(Of UltraComboEditor)(Dlg, "cboTypKontaktu").Value = Kontakt.Typ
-                                              Find(Of Control)(Dlg, "TxtKontakt").Text = Kontakt.Text
-                                              Dlg.BeginInvoke(New MethodInvoker(Sub() Find(Of Button)(Dlg, "BtnOK").PerformClick()))
-                                          End Sub
-                    Tick.Start()
-                    ClickTool(Kontakty, "Nový")
-                End Using
+                ' A new contact opens with no error box.
+                Assert.Empty(ErrorBoxes(Sub() ClickTool(Kontakty, "Nový"),
+                                        Sub(Dlg)
+                                            Find(Of UltraComboEditor)(Dlg, "cboTypKontaktu").Value = Kontakt.Typ
+                                            Find(Of Control)(Dlg, "TxtKontakt").Text = Kontakt.Text
+                                            Find(Of Button)(Dlg, "BtnOK").PerformClick()
+                                        End Sub))
             Next
             Assert.Equal(2, Find(Of UltraGrid)(Kontakty, "Grd").Rows.Count)
         End Using

@@ -311,9 +311,15 @@ Partial Public Class MainForm
         Select Case e.Tool.Key
             Case "VersionHistory"
                 Try
-                    ' The relative file is opened with its associated program. Any failure goes to
-                    ' the common error handler.
-                    System.Diagnostics.Process.Start("VersionHistory.txt")
+                    ' The file beside the program is opened with its associated program; Mono has no
+                    ' such association, so there the desktop's opener (xdg-open) gets it. Any failure
+                    ' goes to the common error handler.
+                    Dim Soubor As String = Path.Combine(Application.StartupPath, "VersionHistory.txt")
+                    If Type.GetType("Mono.Runtime") Is Nothing Then
+                        System.Diagnostics.Process.Start(Soubor)
+                    Else
+                        System.Diagnostics.Process.Start("xdg-open", """" & Soubor & """")
+                    End If
                 Catch ex As Exception
                     Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
                 End Try

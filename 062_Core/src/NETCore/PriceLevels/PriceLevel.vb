@@ -1,5 +1,5 @@
 Namespace NETCore.PriceLevels
-''' <summary>Cenove hladiny (GLOBAL_CenoveHladiny): nazev, sleva v procentech, referencni hladina.</summary>
+''' <summary>Cenove hladiny (GLOBAL_CenoveHladiny): nazev, sleva v procentech (Rabat_Procenta), referencni hladina.</summary>
 Public Class PriceLevel
 
     Friend Shared Function Hodnota(ByVal Sql As String, ByVal ID As Integer) As Object
@@ -11,7 +11,7 @@ Public Class PriceLevel
     End Function
 
     Public Shared Function DiscountPercent(ByVal ID As Integer) As Double
-        Return Database.cSysnum(Hodnota("SELECT SlevaProcenta FROM GLOBAL_CenoveHladiny WHERE ID=@ID", ID) & "")
+        Return Database.cSysnum(Hodnota("SELECT Rabat_Procenta FROM GLOBAL_CenoveHladiny WHERE ID=@ID", ID) & "")
     End Function
 
     ''' <summary>Referencni cenova hladina (Referencni=1); -1, kdyz zadna.</summary>
