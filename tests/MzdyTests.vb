@@ -262,20 +262,34 @@ Public Class MzdyTests
         End Using
     End Sub
 
-    ''' <summary>The proposal's print (TiskSeznamu) lists its own form, the pay slips' print (all overviews) theirs.</summary>
+    ''' <summary>
+    ''' The proposal's print (TiskSeznamu) lists its own form, the pay slips' print (all overviews) theirs,
+    ''' and prints the overview of each of the proposal's items.
+    ''' </summary>
     <Fact>
     Public Sub MZDY_NAVRH_PrintDialogsListTheirForms()
+        NavrhData()
         Using F As New frmNavrhMezd
             F.Show()
             Application.DoEvents()
+            Dim Navrhy = Find(Of ctlNavrhy)(F, "CtlNavrhy1")
+            Navrhnout(Navrhy, 2029, 3)
+            Value("INSERT INTO MZDY_Navrhy_Polozky (ID_Navrh, ID_Osoba) SELECT ID_Navrh, ID_Osoba FROM MZDY_Navrhy_Polozky WHERE ID_Osoba=@ID", IDOsoba)
+            Vybrat(Navrhy, 2029, 3)
             Dim Bar = DirectCast(GetType(frmNavrhMezd).GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
             For Each Tisk In {New With {.Key = "TiskSeznamu", .Form = "Návrh mezd"}, New With {.Key = "TiskPrehledyVsechny", .Form = "Přehled složek mzdy"}}
                 GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Tisk.Key)})
                 Using D = Application.OpenForms.Cast(Of Form).Last(Function(x) x.Name.StartsWith("frmTisk_"))
                     Assert.Equal(Tisk.Form, Find(Of UltraComboEditor)(D, "CboDokument").SelectedItem.DisplayText)
+                    If Tisk.Key = "TiskPrehledyVsechny" Then Find(Of Button)(D, "BtnTisk").PerformClick()
                 End Using
             Next
         End Using
+        Try
+            Assert.Equal(2, CInt(Value("SELECT count(*) FROM OBROLIN_PrintSpooler S JOIN MZDY_Navrhy_Polozky P ON CAST(P.ID AS nvarchar(20))=S.ReportQry WHERE S.ReportName=N'Mzdový list' AND P.ID_Osoba=@ID", IDOsoba)))
+        Finally
+            Value("DELETE OBROLIN_PrintSpooler WHERE ReportName=N'Mzdový list'")
+        End Try
     End Sub
 
     ''' <summary>A locked proposal is neither made again nor deleted; each attempt says so.</summary>
