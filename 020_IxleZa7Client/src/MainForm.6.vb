@@ -311,15 +311,8 @@ Partial Public Class MainForm
         Select Case e.Tool.Key
             Case "VersionHistory"
                 Try
-                    ' The file beside the program is opened with its associated program; Mono has no
-                    ' such association, so there the desktop's opener (xdg-open) gets it. Any failure
-                    ' goes to the common error handler.
-                    Dim Soubor As String = Path.Combine(Application.StartupPath, "VersionHistory.txt")
-                    If Type.GetType("Mono.Runtime") Is Nothing Then
-                        System.Diagnostics.Process.Start(Soubor)
-                    Else
-                        System.Diagnostics.Process.Start("xdg-open", """" & Soubor & """")
-                    End If
+                    ' Any failure goes to the common error handler.
+                    OtevritHistoriiVerzi()
                 Catch ex As Exception
                     Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
                 End Try
@@ -332,6 +325,20 @@ Partial Public Class MainForm
 #End Region
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Opens the version history beside the program (VersionHistory.txt, written by the build) with its
+    ''' associated program; Mono has no such association, so there the desktop's opener (xdg-open) gets it.
+    ''' MainFormV9's tool of the same key opens it too.
+    ''' </summary>
+    Friend Shared Sub OtevritHistoriiVerzi()
+        Dim Soubor As String = Path.Combine(Application.StartupPath, "VersionHistory.txt")
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            System.Diagnostics.Process.Start(Soubor)
+        Else
+            System.Diagnostics.Process.Start("xdg-open", """" & Soubor & """")
+        End If
     End Sub
 
 #End Region

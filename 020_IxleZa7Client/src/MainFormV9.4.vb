@@ -426,9 +426,8 @@ Partial Public Class MainFormV9
 
             Case "VersionHistory"
                 Try
-                    ' The relative file name is resolved against the current directory and opened
-                    ' with its associated program. Failures go to the shared error handler.
-                    Process.Start("VersionHistory.txt")
+                    ' The file beside the program, as MainForm opens it. Failures go to the shared error handler.
+                    MainForm.OtevritHistoriiVerzi()
                 Catch ex As Exception
                     Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
                 End Try
