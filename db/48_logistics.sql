@@ -39,10 +39,11 @@ CREATE TABLE DOPRAVA_CIS_SkupinyDoprav (
 )
 GO
 
--- Products (level 2) under their groups (level 1, ID_Parent); weight per unit in kg.
+-- Products (level 2) under their groups (ID_Parent); a group (level 1) has ID_Parent -1, as the parts
+-- read groups; weight per unit in kg.
 CREATE TABLE SKLAD_Produkty (
     ID int IDENTITY(1,1) PRIMARY KEY,
-    ID_Parent int NULL,
+    ID_Parent int NULL DEFAULT -1,
     Kod_Zbozi nvarchar(50) NULL,
     TecDoc_BrandName nvarchar(100) NULL,
     DINFO_Vaha float NULL,

@@ -14,7 +14,7 @@ CREATE TABLE IOS_PravidlaVyrobcu (
     ID_Vyrobce int NULL,
     Odrezat nvarchar(20) NULL,
     OdrezatZa nvarchar(20) NULL,
-    ZalozitAutomatickyNovyProdukt int NULL,
+    ZalozitAutomatickyNovyProdukt int NULL DEFAULT 0,
     Poznamka nvarchar(255) NULL
 )
 GO

@@ -184,21 +184,23 @@ Public Class CrossTests
     End Sub
 
     ''' <summary>
-    ''' The OE editor as MainForm's 'editorOE' opens it: the left panel finds the group by its code
-    ''' and lists its OE numbers; 'Editovat OE číslo' opens the number's card, whose new number is
-    ''' saved with its search form and shows in the list again.
+    ''' The OE editor as MainForm's 'editorOE' opens it: the left panel finds the group, made as the
+    ''' program makes one (Skupina.Create), by its code and lists its OE numbers; 'Editovat OE číslo'
+    ''' opens the number's card, whose new number is saved with its search form and shows in the list
+    ''' again.
     ''' </summary>
     <Fact>
     Public Sub EditorOE_EditsAnOENumberOfTheGroup()
         Dim Maker = Insert("INSERT INTO CROSS_Vyrobci (Nazev, ID_Typ) VALUES (N'Audi test', 1)")
         Dim Oem = Insert("INSERT INTO CROSS_Oem (OEM_Cislo, OEM_Cislo_EX1, ID_Vyrobce, Nazev_2) VALUES (N'06A 115 561', N'06A115561', @p0, N'Olejový filtr')", Maker)
-        Dim Group = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, TecDoc_BrandName, ID_Level, ID_Parent) VALUES (N'KL 300', N'Mann', 1, -1)")
+        Dim Group = Core.NETCore.Produkty.Skupina.Create("KL 300", -1, "", "", "Mann", -1, "", "", -1, False)
         Insert("INSERT INTO CROSS_Connection (ID_Oem, ID_Produkt) VALUES (@p0, @p1)", Oem, Group)
         Using F As New IxleZa.Cross.frmEditorOE
             F.Show()
             Dim Txt = Find(Of UltraTextEditor)(F, "txtLevyBox")
             Txt.Text = "KL 300"
-            Txt.OnEditorButtonClick(Txt.ButtonsRight("Find"))
+            ' One group found opens at once; the picker (none or several found) is closed.
+            ErrorBoxes(Sub() Txt.OnEditorButtonClick(Txt.ButtonsRight("Find")), Sub(d) d.Close())
             Dim Grd = Find(Of UltraGrid)(F, "GrdLeft")
             WaitFor(Function() Grd.Rows.Count > 0)
             RowOf(Grd, "ID_Oem", Oem).Selected = True

@@ -106,6 +106,9 @@ Public Class EDITests
         Import(MoneyS4File(Tuple.Create("99000001", "1210.00")))
         Assert.Equal(1210.0, Paid(ID))
         Assert.Equal(New Date(2026, 12, 15), CDate(Value("SELECT Datum FROM DOKLADY_Uhrady WHERE ID_Doklad=@ID", ID)))
+        ' Booked in the document's currency too, and the invoice is paid.
+        Assert.Equal(1210.0, CDbl(Value("SELECT sum(Castka_Cizi) FROM DOKLADY_Uhrady WHERE ID_Doklad=@ID", ID)))
+        Assert.Equal(1, CInt(Value("SELECT Je_Uhrazeno FROM DOKLADY WHERE ID=@ID", ID)))
     End Sub
 
     ''' <summary>The file holds what is paid in total: only the rest is booked, and a symbol of no document books nothing.</summary>

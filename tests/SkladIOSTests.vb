@@ -105,6 +105,21 @@ Public Class SkladIOSTests
         Assert.Equal("T008I", Radky(Grd, "name").Single)
     End Sub
 
+    ''' <summary>IOS_MGM: 'Add' on the manufacturer rules tab opens the new rule with no error box.</summary>
+    <Fact>
+    Public Sub IOS_MGM_AddOpensANewManufacturerRule()
+        Dim F = Otevrit()
+        Dim Ctl = Find(Of Control)(F, "CtlPravidla1")
+        Dim Bar = CType(Ctl.GetType.GetProperty("TmPravidlaVyrobcu", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+        Dim Otevreno As Form = Nothing
+        Assert.Empty(ErrorBoxes(Sub() GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools("Add")}),
+                                Sub(d)
+                                    Otevreno = d
+                                    d.Close()
+                                End Sub))
+        Assert.IsType(Of IxleZa.Sklad.FDPravidloVyrobce)(Otevreno)
+    End Sub
+
     ''' <summary>
     ''' The minicross run pairs BO-12345X (brand BOS: cut to -12345, the dash dropped) to group 12345;
     ''' BO-999X (999) has no group and is listed unpaired, and the brand no rule knows is listed unidentified.

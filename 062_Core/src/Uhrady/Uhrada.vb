@@ -6,12 +6,16 @@ Namespace Uhrady
     Public Class Uhrada
 
         ''' <summary>
-        ''' Zapíše úhradu načtenou importem. IsCizi: částka je v cizí měně dokladu. Reversed (obrácený import):
-        ''' částka se bere v cizí měně vždy.
+        ''' Zapíše úhradu načtenou importem jako Create: IsCizi: částka je v cizí měně dokladu
+        ''' (Castka_Cizi), jinak v základní (Castka); druhou částku dá kurz dokladu. Reversed (obrácený
+        ''' import): částka se bere v cizí měně vždy. Pak spočte stav úhrady dokladu.
         ''' </summary>
         Public Shared Function CreateByImport(ByVal IDDoklad As Integer, ByVal Castka As Double, ByVal Datum As Date, ByVal IsCizi As Boolean, ByVal Reversed As Boolean) As Integer
             Dim Cizi As Boolean = IsCizi OrElse Reversed
-            Return CInt(Core.NETCore.Database.Scalar("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka, Castka_Cizi, Castka_Uhrady) VALUES (@ID_Doklad, @Datum, @Castka, @Castka_Cizi, @Castka_Uhrady); SELECT SCOPE_IDENTITY()", "@ID_Doklad", IDDoklad, "@Datum", Datum, "@Castka", If(Cizi, 0, Castka), "@Castka_Cizi", If(Cizi, Castka, 0), "@Castka_Uhrady", Castka))
+            Dim Kurz As Double = NETCore.Doklady.UniversalController.Castka(IDDoklad).Kurz
+            Dim ID As Integer = CInt(Core.NETCore.Database.Scalar("INSERT INTO DOKLADY_Uhrady (ID_Doklad, Datum, Castka, Castka_Cizi, Castka_Uhrady) VALUES (@ID_Doklad, @Datum, @Castka, @Castka_Cizi, @Castka_Uhrady); SELECT SCOPE_IDENTITY()", "@ID_Doklad", IDDoklad, "@Datum", Datum, "@Castka", If(Cizi, Castka * Kurz, Castka), "@Castka_Cizi", If(Cizi, Castka, Castka / Kurz), "@Castka_Uhrady", Castka))
+            Prepocitat(IDDoklad)
+            Return ID
         End Function
 
     

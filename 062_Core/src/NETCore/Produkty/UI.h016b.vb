@@ -19,7 +19,7 @@ Partial Public Class UI
         End Select
         Dim Seznam As New DataTable
         Using ad As New SqlDataAdapter("SELECT ID, isnull(Kod_Zbozi,'') + ' ' + isnull(Nazev_Polozky,'') AS Skupina FROM std_Produkty " &
-                                       "WHERE ID IN (SELECT ID FROM SKLAD_Produkty WHERE isnull(ID_Parent,0)=0) AND (" &
+                                       "WHERE ID IN (SELECT ID FROM SKLAD_Produkty WHERE isnull(ID_Parent,-1)<1) AND (" &
                                        "((@Kde=1 OR @Kde NOT IN (2,3)) AND Kod_Zbozi LIKE @Vzor) OR ((@Kde=2 OR @Kde NOT IN (1,3)) AND Nazev_Polozky LIKE @Vzor) OR " &
                                        "((@Kde=3 OR @Kde NOT IN (1,2)) AND TecDoc_BrandName LIKE @Vzor)) ORDER BY Kod_Zbozi", Database.Connection)
             ad.SelectCommand.Parameters.AddWithValue("@Vzor", Vzor)
