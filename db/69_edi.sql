@@ -46,14 +46,17 @@ GO
 ALTER TABLE DOKLADY_Prijemky ADD ID_Mena_Cizi int NULL
 GO
 
--- VAT of a document by rate.
+-- VAT of a document by rate, in the main currency and in the document's currency (_Cizi).
 CREATE TABLE DOKLADY_DPH (
     ID int IDENTITY(1,1) PRIMARY KEY,
     ID_Doklad int NULL,
     Sazba decimal(18,2) NULL,
     Zaklad decimal(18,2) NULL,
     Dan decimal(18,2) NULL,
-    SDani decimal(18,2) NULL
+    SDani decimal(18,2) NULL,
+    Zaklad_Cizi decimal(18,2) NULL,
+    Dan_Cizi decimal(18,2) NULL,
+    SDani_Cizi decimal(18,2) NULL
 )
 GO
 

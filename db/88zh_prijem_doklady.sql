@@ -85,3 +85,11 @@ SELECT SYSTEM_KONTAKTY.ID, SYSTEM_KONTAKTY.NazevFirmy AS Nazev, SYSTEM_KONTAKTY.
        SYSTEM_KONTAKTY.VychoziFormaUhrady, SYSTEM_KONTAKTY.ID_Stat, S.Val_2 AS ADR_Stat_Zkratka
 FROM SYSTEM_KONTAKTY LEFT JOIN a_Ciselnik S ON S.ID = SYSTEM_KONTAKTY.Stat
 GO
+
+-- 009 Prijem: the number series of received documents' internal numbers (Core Prijate Doklad.Create):
+-- invoices, advance invoices, receipts, credit notes and delivery notes, domestic and in a foreign
+-- currency (038 DocumentSeries.Enums.DocumentType PD_*).
+INSERT INTO DOKLADY_CiselneRady (DruhDokladu, Predpona, PocetMist, Posledni) VALUES
+    (700071, N'PFA', 6, 0), (700081, N'PFAZ', 6, 0), (3, N'PZF', 6, 0), (700072, N'PPP', 6, 0),
+    (700082, N'PPPZ', 6, 0), (700073, N'PDB', 6, 0), (700083, N'PDBZ', 6, 0), (22, N'PDL', 6, 0)
+GO

@@ -28,8 +28,11 @@ Public Class EDITests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Value("DELETE FROM DOKLADY_Uhrady WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE Cislo_Dokladu LIKE 'EDITEST%')")
+        For Each t In {"DOKLADY_Uhrady", "DOKLADY_DPH", "DOKLADY_Polozky", "DOKLADY_CustomInfo"}
+            Value("DELETE FROM " & t & " WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE Cislo_Dokladu LIKE 'EDITEST%')")
+        Next
         Value("DELETE FROM DOKLADY WHERE Cislo_Dokladu LIKE 'EDITEST%'")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy=N'EDITEST partner'; DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'EDITEST'")
         For Each f In Files
             If File.Exists(f) Then File.Delete(f)
         Next
@@ -44,6 +47,28 @@ Public Class EDITests
         Return CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Cislo_Dokladu, VariabilniSymbol, Castka, ID_Mena, Datum, Datum_Splatnost, Datum_ZdanPlneni, Je_Storno) " &
                           "VALUES (2, 1, '" & Cislo & "', '" & VS & "', " & Castka.ToString(Globalization.CultureInfo.InvariantCulture) & ", 1, '" & Datum.ToString("yyyyMMdd") & "', '" & Datum.ToString("yyyyMMdd") & "', '" & Datum.ToString("yyyyMMdd") & "', " & Storno & "); SELECT SCOPE_IDENTITY()"))
     End Function
+
+    ''' <summary>A partner in the Czech Republic (state 5, in the group Tuzemsko).</summary>
+    Private Shared Function Partner() As Integer
+        Return CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Mena, Stat) VALUES (N'EDITEST partner', 0, 1, 5); SELECT SCOPE_IDENTITY()"))
+    End Function
+
+    ''' <summary>Runs the export of type Typ for all centres over Od to [Do] into FileName as the user does, until Done.</summary>
+    Private Shared Sub Export(Typ As IxleZa.EDI.Export.ExportType, Od As Date, [Do] As Date, FileName As String, Done As Func(Of Boolean))
+        ' As MainForm's RunModuleInternal opens ExportToOtherIS.
+        Using F As New IxleZa.EDI.FrmExport
+            F.Show()
+            Application.DoEvents()
+            Find(Of UltraComboEditor)(F, "cboExportType").Value = Typ
+            Find(Of UltraComboEditor)(F, "cboStrediska").Value = -1
+            Find(Of UltraDateTimeEditor)(F, "dtmOd").Value = Od
+            Find(Of UltraDateTimeEditor)(F, "dtmDo").Value = [Do]
+            Find(Of Ixleza.Controls.ITextEditor)(F, "txtFile").Text = FileName
+            Dim Start = Find(Of Ixleza.Controls.IFormButton)(F, "btnStart")
+            GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Start, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            WaitFor(Function() File.Exists(FileName) AndAlso Done())
+        End Using
+    End Sub
 
     Private Function TempFile(Ext As String) As String
         Dim f = Path.Combine(Path.GetTempPath, "editest_" & Guid.NewGuid.ToString("N") & Ext)
@@ -128,19 +153,7 @@ Public Class EDITests
         Invoice("EDITEST4", "99000004", 500, New Date(2026, 11, 20), Storno:=1)
         Invoice("EDITEST5", "99000005", 999, New Date(2026, 10, 31))
         Dim FileName = TempFile(".csv")
-        ' As MainForm's RunModuleInternal opens ExportToOtherIS.
-        Using F As New IxleZa.EDI.FrmExport
-            F.Show()
-            Application.DoEvents()
-            Find(Of UltraComboEditor)(F, "cboExportType").Value = IxleZa.EDI.Export.ExportType.AlfaSoftVydaneDokladyCSV
-            Find(Of UltraComboEditor)(F, "cboStrediska").Value = -1
-            Find(Of UltraDateTimeEditor)(F, "dtmOd").Value = New Date(2026, 11, 1)
-            Find(Of UltraDateTimeEditor)(F, "dtmDo").Value = New Date(2026, 11, 30)
-            Find(Of Ixleza.Controls.ITextEditor)(F, "txtFile").Text = FileName
-            Dim Start = Find(Of Ixleza.Controls.IFormButton)(F, "btnStart")
-            GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Start, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
-            WaitFor(Function() File.Exists(FileName) AndAlso File.ReadAllText(FileName).Contains("EDITEST4"))
-        End Using
+        Export(IxleZa.EDI.Export.ExportType.AlfaSoftVydaneDokladyCSV, New Date(2026, 11, 1), New Date(2026, 11, 30), FileName, Function() File.ReadAllText(FileName).Contains("EDITEST4"))
         ' Read back: a header, then one line per document of the period in the file's own columns.
         Dim Lines = File.ReadAllLines(FileName)
         Dim Head = Lines(0).Split(";"c).ToList
@@ -154,6 +167,46 @@ Public Class EDITests
         Dim Storno = Rows.Single(Function(r) r(Head.IndexOf("CisloDokladu")) = "EDITEST4")
         Assert.Equal("FS", Storno(Head.IndexOf("Typ")))
         Assert.Equal(0.0, CDbl(Storno(Head.IndexOf("CastkaCelkem"))))
+    End Sub
+
+    ''' <summary>
+    ''' Symfonia's issued documents: an invoice made through Core (300 at 21 %, recalculated) is written
+    ''' with its VAT row, the tax and the base each in the main and in the document's currency.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportToOtherIS_SymfoniaWritesAnIssuedInvoiceWithItsVATRow()
+        Dim IDPartner = Partner()
+        Dim Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_SazbaDPH) VALUES (1, N'EDITEST', 1) SELECT SCOPE_IDENTITY()"))
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, @ID, N'EDITEST') SELECT SCOPE_IDENTITY()", Skupina))
+        Dim ID = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.IDPartner = IDPartner, .IDPrijemce = IDPartner, .CisloDokladu = "EDITEST9"})
+        Core.NETCore.Doklady.Vydane.Polozka.CreateItemOtherCurrency(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, ID, Produkt, -1, -1, 1, "", 0, 300, 300, 1, 0, True, -1, False, -1, -1, -1, -1, -1, False, -1, -1, -1, -1, -1)
+        Core.NETCore.Doklady.Vydane.Doklad.PrepocetDokladu(ID)
+        ' A month no other test's documents fall in.
+        Value("UPDATE DOKLADY SET Datum='20260715' WHERE ID=@ID", ID)
+        Dim FileName = TempFile(".csv")
+        Export(IxleZa.EDI.Export.ExportType.SymfoniaVydaneDokladyCSV, New Date(2026, 7, 1), New Date(2026, 7, 31), FileName, Function() File.ReadAllLines(FileName).Count(Function(l) l.Contains("EDITEST9")) = 3)
+        ' The invoice's line (363 in total), then its VAT row's tax and base lines: amount, amount in the currency, currency, rate, VAT rate.
+        Dim Lines = File.ReadAllLines(FileName).Where(Function(l) l.Contains("EDITEST9")).ToList
+        Assert.Contains("|363|363|CZK|1|", Lines(0))
+        Assert.Contains("|63|63|CZK|1|21|", Lines(1))
+        Assert.Contains("|300|300|CZK|1|21|", Lines(2))
+    End Sub
+
+    ''' <summary>
+    ''' Pohoda's received documents: a received invoice made through Core gets the next internal number of
+    ''' the received invoices' series, which the file carries as the number beside the supplier's number.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportToOtherIS_PohodaWritesAReceivedInvoiceWithItsInternalNumber()
+        Dim IDPartner = Partner()
+        Dim Dalsi = CInt(Value("SELECT Posledni + 1 FROM DOKLADY_CiselneRady WHERE DruhDokladu=700071"))
+        Dim Datum = New Date(2026, 7, 15)
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.FakturaPrijata, IDPartner, IDPartner, 1, "EDITEST10", Datum, Datum, Datum, Datum, False, False, False, 2026, 7, 1, 1, 1)
+        Assert.Equal("PFA" & Dalsi.ToString("000000"), Core.NETCore.Doklady.Prijate.Doklad.CisloInterni(ID))
+        Dim FileName = TempFile(".xml")
+        Export(IxleZa.EDI.Export.ExportType.PohodaPrijateDokladyXML, New Date(2026, 7, 1), New Date(2026, 7, 31), FileName, Function() File.ReadAllText(FileName).Contains("</dat:dataPack>"))
+        Dim Faktura = XDocument.Load(FileName).Descendants.Single(Function(x) x.Name.LocalName = "originalDocument" AndAlso x.Value = "EDITEST10").Parent
+        Assert.Equal(Core.NETCore.Doklady.Prijate.Doklad.CisloInterni(ID), Faktura.Descendants.Single(Function(x) x.Name.LocalName = "numberRequested").Value)
     End Sub
 
     ''' <summary>

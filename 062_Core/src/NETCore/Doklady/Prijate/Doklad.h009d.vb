@@ -34,11 +34,12 @@ Partial Public Class Doklad
     End Sub
 
     ''' <summary>
-    ''' Zkopiruje prijaty doklad ID s jeho polozkami do noveho prijateho dokladu (bez cisla a bez
-    ''' vazeb na prijemky); s Otevrit jej otevre. Vraci ID noveho dokladu.
+    ''' Zkopiruje prijaty doklad ID s jeho polozkami do noveho prijateho dokladu (bez cisla, s novym
+    ''' internim cislem, bez vazeb na prijemky); s Otevrit jej otevre. Vraci ID noveho dokladu.
     ''' </summary>
     Public Shared Function CopyToIncomming(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer, ByVal Otevrit As Boolean) As Integer
         Dim IDNovy As Integer = KopieRadku("DOKLADY", "ID", ID, New Dictionary(Of String, Object) From {{"Cislo_Dokladu", ""}, {"ID_Uzivatel", CurrentConnection.mdCurrent.User.ID}})
+        NoveCisloInterni(Session, IDNovy)
         For Each IDPolozka As Integer In Seznam("SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=@ID ORDER BY ID", ID)
             KopieRadku("DOKLADY_Polozky", "ID", IDPolozka, New Dictionary(Of String, Object) From {{"ID_Doklad", IDNovy}, {"ID_Prijemka", DBNull.Value}, {"ID_SkladKarta", DBNull.Value}})
         Next

@@ -1,3 +1,5 @@
+Imports Rady = Core.[Shared].DocumentSeries.Enums.DocumentType
+
 Namespace NETCore.Doklady.Prijate
 ''' <summary>
 ''' Drzi rozhrani, ktere pri startu preda MapClasses (SetNew), a vraci ho (GetNew).
@@ -22,7 +24,8 @@ Public Class Doklad
 
     ''' <summary>
     ''' Zalozi prijaty doklad (DOKLADY, typ prijate) druhu Druh od dodavatele IDKontakt s cislem,
-    ''' daty, uctovacim obdobim a menou (zahranicni, bez DPH, zavazek mimo IS); vraci jeho ID.
+    ''' daty, uctovacim obdobim a menou (zahranicni, bez DPH, zavazek mimo IS) a s internim cislem z rady
+    ''' jeho druhu (NoveCisloInterni); vraci jeho ID.
     ''' </summary>
     Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal Druh As Vydane.Enums.Druhy, ByVal IDKontakt As Integer, ByVal IDPrijemce As Integer, ByVal IDStredisko As Integer,
                                   ByVal Cislo As String, ByVal Datum As Date, ByVal DatumSplatnosti As Date, ByVal DatumZdanPlneni As Date, ByVal DatumPrijeti As Date, ByVal Zahranicni As Boolean,
@@ -37,11 +40,33 @@ Public Class Doklad
             For i As Integer = 0 To p.Length - 1 Step 2
                 cm.Parameters.AddWithValue(CStr(p(i)), p(i + 1))
             Next
-            Return CInt(cm.ExecuteScalar)
+            Dim NoveID As Integer = CInt(cm.ExecuteScalar)
+            NoveCisloInterni(Session, NoveID)
+            Return NoveID
         Finally
             Database.Close(cm)
         End Try
     End Function
+
+    ''' <summary>
+    ''' Zapise prijatemu dokladu ID interni cislo (Cislo_Interni): dalsi cislo rady jeho druhu (zalohova
+    ''' faktura, dodaci list, paragon, dobropis, jinak faktura; zahranicni doklad zahranicni radu, ma-li
+    ''' ji druh) na stredisku dokladu.
+    ''' </summary>
+    Private Shared Sub NoveCisloInterni(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer)
+        Dim d As DataRow = Database.Tabulka("SELECT ID_DruhDokladu, isnull(Je_Zahranicni,0) AS Zahranicni, ID_Stredisko FROM DOKLADY WHERE ID=@ID", "@ID", ID).Rows(0)
+        Dim Zahranicni As Boolean = CInt(d("Zahranicni")) = 1
+        Dim Rada As Rady
+        Select Case CType(CInt(d("ID_DruhDokladu")), Vydane.Enums.Druhy)
+            Case Vydane.Enums.Druhy.FakturaZalohova : Rada = Rady.PD_ZalohovaFaktura
+            Case Vydane.Enums.Druhy.DodaciList : Rada = Rady.PD_DodaciList
+            Case Vydane.Enums.Druhy.Paragon : Rada = If(Zahranicni, Rady.PD_Paragon_Zahranicni, Rady.PD_Paragon)
+            Case Vydane.Enums.Druhy.Dobropis : Rada = If(Zahranicni, Rady.PD_Dobropis_Zahranicni, Rady.PD_Dobropis)
+            Case Else : Rada = If(Zahranicni, Rady.PD_Faktura_Zahranicni, Rady.PD_Faktura)
+        End Select
+        Dim Stredisko As New CurrentConnection.CurrentSessionInfo(CInt(Val(d("ID_Stredisko") & "")), Session.IDSklad)
+        Database.Execute("UPDATE DOKLADY SET Cislo_Interni=@Cislo WHERE ID=@ID", "@Cislo", DocumentSeries.Series.GetFinalSeries(Stredisko, CType(Rada, DocumentSeries.Enums.DocumentType)).Number, "@ID", ID)
+    End Sub
 
     ''' <summary>
     ''' Prida na prijaty doklad IDDoklad polozku zbozi skupiny IDSkupina v mnozstvi Mnozstvi s cenou

@@ -123,14 +123,15 @@ Public Class Doklad
     ''' <summary>
     ''' Prepocte doklad z jeho polozek, jak ho ctou jeho obrazovky: zaklad, DPH a celkem s DPH (i v cizi
     ''' mene), castku k uhrade (celkem s DPH bez odectenych zaloh) zaokrouhlenou dle dokladu s rozdilem v
-    ''' Castka_Zaokrouhleni a rozpis DPH (DOKLADY_DPH) po sazbach polozek.
+    ''' Castka_Zaokrouhleni a rozpis DPH (DOKLADY_DPH) po sazbach polozek (i v cizi mene).
     ''' </summary>
     Public Shared Sub PrepocetDokladu(ByVal ID As Integer)
         Database.Execute("UPDATE DOKLADY SET Castka_Zaklad=s.Z, Castka_DPH=s.D, Castka_Celkem=s.Z+s.D, Castka_Zaklad_Cizi=s.ZC, Castka_DPH_Cizi=s.DC, Castka_Celkem_Cizi=s.ZC+s.DC " &
                          "FROM DOKLADY, (SELECT isnull(sum(Cena_Celkem_PoSleve),0) AS Z, isnull(sum(Cena_Celkem_DPH),0) AS D, isnull(sum(Cena_Celkem_PoSleve_Cizi),0) AS ZC, isnull(sum(Cena_Celkem_DPH_Cizi),0) AS DC " &
                          "FROM DOKLADY_Polozky WHERE ID_Doklad=@ID) s WHERE DOKLADY.ID=@ID; DELETE FROM DOKLADY_DPH WHERE ID_Doklad=@ID; " &
-                         "INSERT INTO DOKLADY_DPH (ID_Doklad, Sazba, Sazba_Nazev, Zaklad, Dan, sDani, IsRounding) SELECT @ID, isnull(DPHSazba,0), convert(nvarchar(20), isnull(DPHSazba,0)) + ' %', " &
-                         "sum(isnull(Cena_Celkem_PoSleve,0)), sum(isnull(Cena_Celkem_DPH,0)), sum(isnull(Cena_Celkem_PoSleve,0) + isnull(Cena_Celkem_DPH,0)), 0 FROM DOKLADY_Polozky WHERE ID_Doklad=@ID GROUP BY isnull(DPHSazba,0)", "@ID", ID)
+                         "INSERT INTO DOKLADY_DPH (ID_Doklad, Sazba, Sazba_Nazev, Zaklad, Dan, sDani, Zaklad_Cizi, Dan_Cizi, SDani_Cizi, IsRounding) SELECT @ID, isnull(DPHSazba,0), convert(nvarchar(20), isnull(DPHSazba,0)) + ' %', " &
+                         "sum(isnull(Cena_Celkem_PoSleve,0)), sum(isnull(Cena_Celkem_DPH,0)), sum(isnull(Cena_Celkem_PoSleve,0) + isnull(Cena_Celkem_DPH,0)), " &
+                         "sum(isnull(Cena_Celkem_PoSleve_Cizi,0)), sum(isnull(Cena_Celkem_DPH_Cizi,0)), sum(isnull(Cena_Celkem_PoSleve_Cizi,0) + isnull(Cena_Celkem_DPH_Cizi,0)), 0 FROM DOKLADY_Polozky WHERE ID_Doklad=@ID GROUP BY isnull(DPHSazba,0)", "@ID", ID)
         For Each d As DataRow In Database.Tabulka("SELECT Castka_Celkem - isnull(Castka_Zaloha,0) AS K, Castka_Celkem_Cizi - isnull(Castka_Zaloha_Cizi,0) AS KC, isnull(Zaokrouhleni_Styl,0) AS Styl, isnull(Zaokrouhleni_Typ,0) AS Typ FROM DOKLADY WHERE ID=@ID", "@ID", ID).Rows
             Dim K As Double = Zaokrouhlit(CDbl(d("K")), d), KC As Double = Zaokrouhlit(CDbl(d("KC")), d)
             Database.Execute("UPDATE DOKLADY SET Castka=@K, Castka_Zaokrouhleni=@Z, Castka_Cizi=@KC, Castka_Zaokrouhleni_Cizi=@ZC WHERE ID=@ID", "@K", K, "@Z", K - CDbl(d("K")), "@KC", KC, "@ZC", KC - CDbl(d("KC")), "@ID", ID)
