@@ -79,15 +79,7 @@ Public Class EDIDodavateleTests
     Private Function FetchAndImport(F As Ixleza.Controls.IForm, Configure As Action(Of Integer), Optional Rows As Integer = 1) As String
         ' A message box the screen shows (a failed fetch) is closed and its text fails the test.
         Dim Messages As New List(Of String)
-        Using Tick As New Timer With {.Interval = 100}
-            AddHandler Tick.Tick, Sub()
-                                      Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso x IsNot F)
-                                      If Dlg Is Nothing Then Return
-                                      Dim Text = Dlg.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                      Messages.Add(If(Text Is Nothing, Dlg.Text, CStr(Text.GetValue(Dlg))))
-                                      Dlg.Close()
-                                  End Sub
-            Tick.Start()
+        Using Tick = CloseBoxes(Messages)
             F.Show()
             Application.DoEvents()
             ' The centre whose login to the service is used.
@@ -124,6 +116,22 @@ Public Class EDIDodavateleTests
             End Using
         End Using
         Return l
+    End Function
+
+    ''' <summary>009's EDI receipt (ImportEDI, opened for Type) of the documents saved as a file in the program's own XML, imported as the user does; returns its log.</summary>
+    Private Function ImportEDI(Type As IxleZa.EDI.ImportEDI.ImportType, Doc As Xml.XmlDocument) As String
+        Dim FileName = Path.Combine(Store, "edi.xml")
+        Doc.Save(FileName)
+        Using F As New IxleZa.EDI.ImportEDI(Type)
+            F.Show()
+            ' The centre the documents are received for (a control the tabs share), and the file the user picks in the window's file dialog.
+            CType(Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(F, "tbDefault").SharedControls("CboStredisko"), Infragistics.Win.UltraWinEditors.UltraComboEditor).SelectedIndex = 0
+            Find(Of Control)(F, "txtNazevSouboru").Text = FileName
+            F.GetType.GetMethod("ValidateFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, Nothing)
+            Assert.Equal(2, Find(Of UltraGrid)(F, "grd").Rows.Count)
+            Find(Of Ixleza.Controls.IStandardButton)(F, "btn_ImportStart").PerformClick()
+            Return Find(Of Control)(F, "txtResult").Text
+        End Using
     End Function
 #End Region
 
@@ -391,25 +399,32 @@ Public Class EDIDodavateleTests
             Next
             Notes.Add(Note)
         Next
-        Dim FileName = Path.Combine(Store, "dodaci.xml")
-        Notes.SaveToXML_Ixleza().Save(FileName)
-
-        Dim Log As String
-        Using F As New IxleZa.EDI.ImportEDI(IxleZa.EDI.ImportEDI.ImportType.DeliveryNote)
-            F.Show()
-            ' The centre the documents are received for (a control the tabs share), and the file the user picks in the window's file dialog.
-            CType(Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(F, "tbDefault").SharedControls("CboStredisko"), Infragistics.Win.UltraWinEditors.UltraComboEditor).SelectedIndex = 0
-            Find(Of Control)(F, "txtNazevSouboru").Text = FileName
-            F.GetType.GetMethod("ValidateFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, Nothing)
-            Assert.Equal(2, Find(Of UltraGrid)(F, "grd").Rows.Count)
-            Find(Of Ixleza.Controls.IStandardButton)(F, "btn_ImportStart").PerformClick()
-            Log = Find(Of Control)(F, "txtResult").Text
-        End Using
+        Dim Log = ImportEDI(IxleZa.EDI.ImportEDI.ImportType.DeliveryNote, Notes.SaveToXML_Ixleza())
 
         Assert.Equal({Tuple.Create(Product, 3.0), Tuple.Create(-1, 3.0)}, Items("EDIONLINE-XML1").OrderByDescending(Function(t) t.Item1))
         Assert.Contains("SUP-999 Položka nenalezena v převodníku MiniCROSS", Log)
         Assert.Contains("Nenalezena vazba na dodavatele", Log)
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE Cislo_Dokladu=N'EDIONLINE-XML2'")))
+    End Sub
+
+    ''' <summary>
+    ''' ImportEDI of an invoice file in the program's own XML: both invoices of our supplier come with
+    ''' their goods line, written as a text item bearing the supplier's code.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportEDI_InvoicesOfAFileAreImportedWithTheirItems()
+        Value("UPDATE SYSTEM_Kontakty SET ICO=N'99887766' WHERE ID=@ID", Supplier)
+        Dim Invoices As New InterfaceDefinition.RALMETECInformation.InvoiceList
+        For Each n In {Tuple.Create(1L, "EDIONLINE-FA1"), Tuple.Create(2L, "EDIONLINE-FA2")}
+            Dim Invoice As New InterfaceDefinition.RALMETECInformation.Invoice(n.Item1, "", 1, n.Item2, Date.Today, Date.Today, Date.Today, "", "", "", 120, 145, 0, 145, False, "CZK", "CZK", 1, "") With {.DistributorRegNo1 = "99887766"}
+            Invoice.Items.Add("SUP-100", New InterfaceDefinition.RALMETECInformation.InvoiceItem(1, 1, -1, -1, "SUP-100", "SUP-100", "", 3, 0, 40, 48, 120, 145, 120, "ks", "Filtr", "", "", -1, 21, "", "", ""))
+            Invoices.Add(Invoice)
+        Next
+        ImportEDI(IxleZa.EDI.ImportEDI.ImportType.Invoices, Invoices.SaveToXML_Ixleza())
+
+        Assert.Equal({Tuple.Create(-1, 3.0)}, Items("EDIONLINE-FA1"))
+        Assert.Equal({Tuple.Create(-1, 3.0)}, Items("EDIONLINE-FA2"))
+        Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky p JOIN DOKLADY d ON d.ID=p.ID_Doklad WHERE d.ID_Kontakt=@ID AND p.ID_Typ=7 AND p.Cizi_Kod=N'SUP-100'", Supplier)))
     End Sub
 
 #End Region

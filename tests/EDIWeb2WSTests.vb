@@ -5,7 +5,8 @@ Imports Core.Login.Enums
 ''' <summary>
 ''' 023 against the program's own exchange service Web2WS (stubs/Web2WS; the supplier's WEB2_URL points
 ''' at it, the binding is the endpoint of the program's configuration): the full EDI transfer (order,
-''' delivery note at the supplier, received on stock) and the supplier order sent through the service;
+''' delivery note at the supplier, received on stock), the supplier order sent through the service and
+''' the supplier's automated EDI task (its delivery notes taken on stock);
 ''' and the MotoProfil delivery-note import (ImportPrijDodListyMP) through the endpoint WSMotoKlientSoap
 ''' of the program's configuration, pointed at stubs/MotoprofilWS. Each test fills the stand-in's store.
 ''' </summary>
@@ -58,6 +59,7 @@ Public Class EDIWeb2WSTests
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID", Supplier)
+        Value("DELETE FROM GLOBAL_Tasks WHERE EDI_IDPartner=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Supplier)
         Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID", Product)
         Directory.Delete(Store, True)
@@ -84,6 +86,14 @@ Public Class EDIWeb2WSTests
     ' Under Mono a WCF call made on a thread whose synchronization context is the windows' one may
     ' wait for its own reply until the timeout (the reply is posted to the waiting thread); the
     ' screens that call their service on the window's thread are therefore driven without it.
+
+    ''' <summary>Drives the test's windows without the windows' synchronization context (Dispose restores it).</summary>
+    Private Sub WithoutWindowsContext()
+        Context = Threading.SynchronizationContext.Current
+        ContextSaved = True
+        WindowsFormsSynchronizationContext.AutoInstall = False
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+    End Sub
 
     ''' <summary>
     ''' The full EDI transfer as Core's EDIOnline runs it (PCL.FullEDITransport): its dialog orders
@@ -170,6 +180,41 @@ Public Class EDIWeb2WSTests
         Assert.True(File.Exists(Path.Combine(Store, "objednavky", "zak1", "1.xml")))
         Assert.Equal(1, CInt(Value("SELECT Je_Odeslano FROM OBJEDNAVKY WHERE ID=@ID", Order)))
     End Sub
+
+    ''' <summary>
+    ''' The supplier's EDI task (GLOBAL_Tasks type 5 as frmEDITask saves it: the centre's delivery notes
+    ''' of the last day, taken on stock) run with the tool RunTask of the task list in the EDI window
+    ''' that the partner card opens (frmEDIConfig): the service's delivery note, fetched with the
+    ''' centre's login, becomes a received delivery note of our product, taken on stock and locked.
+    ''' </summary>
+    <Fact>
+    Public Sub AutomatedTask_RunFromThePartnersEDIWindowReceivesTheServicesDeliveryNoteOnStock()
+        Dim Centre = Core.NETCore.Strediska.UI.BranchList.First
+        Value("UPDATE SYSTEM_Kontakty SET EDISupplierWSType=1, EDIAvailability=1, EDIUseStrediskoLogin=1 WHERE ID=@ID", Supplier)
+        Value("INSERT INTO SYSTEM_Kontakty_EDISettings (IDPartner, IDStredisko, Login, Pass) VALUES (@ID, " & Centre & ", N'zak1', N'heslo1')", Supplier)
+        Dim Note As New InterfaceDefinition.RALMETECInformation.DeliveryNote With {.DeliveryNoteID = 1, .Number = "W2W-AUTO", .DateCreated = Date.Today, .CurrencyOfPayment = "CZK"}
+        Note.Items.Add("MP-100", New InterfaceDefinition.RALMETECInformation.DeliveryNoteItem(1, 1, -1, -1, "MP-100", "MP-100", "", 3, 0, 40, 48, 120, 145, 120, "ks", "Filtr", "", 21, "", ""))
+        Directory.CreateDirectory(Path.Combine(Store, "dodaci", "zak1"))
+        Using s = File.Create(Path.Combine(Store, "dodaci", "zak1", "1.xml"))
+            Call New Runtime.Serialization.DataContractSerializer(Note.GetType).WriteObject(s, Note)
+        End Using
+        Value("INSERT INTO GLOBAL_Tasks (Popis, IDTaskType, EDI_IDPartner, EDI_IDStredisko, EDI_GetDeliveryNotes, EDI_GetInvoices, EDI_AutoCommit, EDI_DaysBack, EDI_ErrBehavior) " &
+              "VALUES (N'W2W', 5, @ID, " & Centre & ", 1, 0, 1, 1, 2)", Supplier)
+        Core.NETCore.EDI.EDIOnline.SetNew(IxleZa.EDI.PCL.GetInterface)
+        ' The service is called on the window's thread (see above).
+        WithoutWindowsContext()
+        Dim Messages As New List(Of String)
+        Using Tick = CloseBoxes(Messages), F As New Ixleza.Partneri.frmEDIConfig(Supplier)
+            F.Show()
+            Dim Tasks = Find(Of Ixleza.Partneri.ctlEDIAutomatedTasks)(F, "CtlEDIAutomatedTasks1")
+            Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(Tasks, "Grd").Rows.Single.Selected = True
+            Dim Bar = Tasks.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Tasks)
+            GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {CType(Bar, Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).Tools("RunTask")})
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal({Tuple.Create(Product, 3.0)}, Items("W2W-AUTO"))
+        Assert.Equal(1, CInt(Value("SELECT isnull(Uzamceno,0) FROM DOKLADY WHERE ID_Kontakt=@ID", Supplier)))
+    End Sub
 #End Region
 
 #Region "MotoProfil"
@@ -179,10 +224,7 @@ Public Class EDIWeb2WSTests
     ''' </summary>
     Private Function Motoprofil() As Action(Of Integer)
         ' The screen makes its client and calls the service on the window's thread (see Web2WS above).
-        Context = Threading.SynchronizationContext.Current
-        ContextSaved = True
-        WindowsFormsSynchronizationContext.AutoInstall = False
-        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+        WithoutWindowsContext()
         MotoprofilWS.Server.Start(Port(1), Store)
         Dim Map As New Configuration.ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
         Dim Config = Configuration.ConfigurationManager.OpenMappedExeConfiguration(Map, Configuration.ConfigurationUserLevel.None)
@@ -208,15 +250,7 @@ Public Class EDIWeb2WSTests
         File.WriteAllLines(Path.Combine(Store, "dodaci", "31.txt"), {Date.Today.ToString("yyyy-MM-dd") & "|MPDL-1", "|MP-100|ks|80|23|3", "|MP-999|ks|*|23|1"})
         ' A message box the screen shows (a failed fetch) is closed and its text fails the test.
         Dim Messages As New List(Of String)
-        Using Tick As New Timer With {.Interval = 100}, F As New IxleZa.EDI.ImportPrijDodListyMP(Supplier)
-            AddHandler Tick.Tick, Sub()
-                                      Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso x IsNot F)
-                                      If Dlg Is Nothing Then Return
-                                      Dim Text = Dlg.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                      Messages.Add(If(Text Is Nothing, Dlg.Text, CStr(Text.GetValue(Dlg))))
-                                      Dlg.Close()
-                                  End Sub
-            Tick.Start()
+        Using Tick = CloseBoxes(Messages), F As New IxleZa.EDI.ImportPrijDodListyMP(Supplier)
             F.Show()
             Application.DoEvents()
             Dim Centre = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboStredisko")

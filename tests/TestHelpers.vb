@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Windows.Forms
 
-''' <summary>What the screens' tests share: one value read from the database, a control found by name.</summary>
+''' <summary>What the screens' tests share: one value read from the database, a control found by name, message boxes closed.</summary>
 Public Module TestHelpers
     Public Function Value(Sql As String, Optional ID As Integer = 0) As Object
         Using cn = Core.NETCore.Database.Connection
@@ -14,6 +14,20 @@ Public Module TestHelpers
 
     Public Function Find(Of T As Control)(c As Control, Name As String) As T
         Return CType(c.Controls.Find(Name, True).First(), T)
+    End Function
+
+    ''' <summary>A started timer that closes each message box the screens show and adds its text to Messages.</summary>
+    Public Function CloseBoxes(Messages As List(Of String)) As Timer
+        Dim Tick As New Timer With {.Interval = 100}
+        AddHandler Tick.Tick, Sub()
+                                  Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                  If Dlg Is Nothing Then Return
+                                  Dim Text = Dlg.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                  Messages.Add(If(Text Is Nothing, Dlg.Text, CStr(Text.GetValue(Dlg))))
+                                  Dlg.Close()
+                              End Sub
+        Tick.Start()
+        Return Tick
     End Function
 
     Private Start As IxleZa._7.Client.IxlezaApplicationFramework.IxlezaAppFramework

@@ -70,7 +70,8 @@ Namespace ClassesWS
         <DataMember()> RelationAlreadyExists_SetActive = 102
         <DataMember()> RelationAlreadyExists_AlreadyActive = 103
 
-        <DataMember()> SUCCESS = 2
+        ''' <summary>Success as 023's EDI automater reads it: the same OK that the Web2WS service returns and the EDI import reads.</summary>
+        <DataMember()> SUCCESS = OK
         <DataMember()> FAILED = 3
         <DataMember()> WrongCredentials = 710
         <DataMember()> ServiceAccessNotAllowed = 711

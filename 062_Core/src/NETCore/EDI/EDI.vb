@@ -15,8 +15,9 @@ End Class
 ''' <summary>On-line EDI sluzby dodavatelu (Dodavatel.EDISupplierWSType).</summary>
 Partial Public Class EDIOnline
     Public Enum EdiWSTypes
-        None = 0
         Ixleza_Web2_ws = 1
+        ''' <summary>Vlastni sluzba Ixleza WEB2 (typ, ktery okno EDI dodavatele uklada jako Ixleza_Web2_ws), jak ji automat EDI (023) stahuje prihlasenim strediska.</summary>
+        None = Ixleza_Web2_ws
         aci_i6_ws = 2
         motoprofil_ws = 3
         polcar_ws = 4

@@ -11,12 +11,14 @@ Partial Public Class Doklad
     End Sub
 
     ''' <summary>
-    ''' Nezbozova (textova) polozka prijateho dokladu: text a oznaceni, mnozstvi a cena bez vazby na
-    ''' produkt; IDSkupina je produkt, pokud ho dodavatel uvadi.
+    ''' Nezbozova (textova) polozka prijateho dokladu: kod polozky dodavatele (Cizi_Kod), text a oznaceni,
+    ''' mnozstvi a cena bez vazby na produkt.
     ''' </summary>
     Public Shared Function CreateItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal BezDPH As Boolean, ByVal Kurz As Double, ByVal Mnozstvi As Double,
-                                      ByVal IDSkupina As Integer, ByVal Text As String, ByVal Oznaceni As String, ByVal CenaMJ As Double, ByVal CenaCelkem As Double) As Integer
-        Return CreateItem(Session, IDDoklad, Enums.TypZobrazeniPolozek.Vse, BezDPH, CInt(Vydane.Enums.TypPolozky.Text), Mnozstvi, IDSkupina, Oznaceni, Text, Text, CenaMJ, CenaCelkem, 0, 0, 0, Text, True)
+                                      ByVal Kod As String, ByVal Text As String, ByVal Oznaceni As String, ByVal CenaMJ As Double, ByVal CenaCelkem As Double) As Integer
+        Dim ID As Integer = CreateItem(Session, IDDoklad, Enums.TypZobrazeniPolozek.Vse, BezDPH, CInt(Vydane.Enums.TypPolozky.Text), Mnozstvi, -1, Kod, Text, Oznaceni, CenaMJ, CenaCelkem, 0, 0, 0, Text, True)
+        Database.Execute("UPDATE DOKLADY_Polozky SET Cizi_Kod=@Kod WHERE ID=@ID", "@Kod", Kod & "", "@ID", ID)
+        Return ID
     End Function
 End Class
 
