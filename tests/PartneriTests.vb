@@ -38,7 +38,10 @@ Public Class PartneriTests
         Const Profily = " IN (SELECT -ID FROM SYSTEM_Kontakty_Settings_Profiles WHERE ProfileName LIKE N'Test 046%')"
         Value("DELETE FROM SYSTEM_Kontakty_Settings WHERE IDPartner" & Profily & "; DELETE FROM SYSTEM_Kontakty_SettingsOrder WHERE IDPartner" & Profily)
         Value("DELETE FROM SYSTEM_Kontakty_Settings_Profiles WHERE ProfileName LIKE N'Test 046%'")
-        For Each t In {"SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID", "SYSTEM_Kontakty_CislaUctu WHERE KontaktID", "SYSTEM_Kontakty_Settings WHERE IDPartner", "SYSTEM_Kontakty_SettingsOrder WHERE IDPartner", "GLOBAL_Tasks WHERE LIC_IDPartner",
+        For Each t In {"DOKLADY_Polozky", "DOKLADY_DPH", "DOKLADY_CustomInfo"}
+            Value("DELETE FROM " & t & " WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt" & Ours & ")")
+        Next
+        For Each t In {"DOKLADY WHERE ID_Kontakt", "SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID", "SYSTEM_Kontakty_CislaUctu WHERE KontaktID", "SYSTEM_Kontakty_Settings WHERE IDPartner", "SYSTEM_Kontakty_SettingsOrder WHERE IDPartner", "GLOBAL_Tasks WHERE LIC_IDPartner",
                        "SYSTEM_Kontakty_BonusPoints WHERE ID_Partner", "SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner", "SYSTEM_Kontakty_CRM_Session WHERE IDKontakt", "SYSTEM_Kontakty_Indivceny WHERE ID_Kontakt"}
             Value("DELETE FROM " & t & Ours)
         Next
@@ -560,6 +563,26 @@ Public Class PartneriTests
                     End Sub)
         End Using
         Assert.Equal("Servis ložisek 2027|-1|-1|-1", Sql("SELECT Popis + '|' + convert(nvarchar(10), LIC_AutoPrintIDReport1) + '|' + convert(nvarchar(10), LIC_AutoPrintIDReport2) + '|' + convert(nvarchar(10), LIC_AutoSendEmailIDReport) FROM GLOBAL_Tasks WHERE LIC_IDPartner=@P0", P) & "")
+    End Sub
+
+    ''' <summary>A licence run from the licence list (Spustit) invoices its partner the line that is due.</summary>
+    <Fact>
+    Public Sub Licence_RunMakesItsInvoiceWithTheLicenceLine()
+        Dim P = NewPartner("Test 046 Ložiska")
+        Dim Produkt = CInt(Sql("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T046C', 2); SELECT SCOPE_IDENTITY()"))
+        Dim L = CInt(Sql("INSERT INTO GLOBAL_Tasks (Popis, IDTaskType, LIC_IDPartner, LIC_IDMena, Active) VALUES (N'Licence S14 ložiska', 110, @P0, @P1, 1); SELECT SCOPE_IDENTITY()", P, Core.Setting.SettingForMenaKurz.HlavniObchodniMena))
+        Sql("INSERT INTO GLOBAL_Tasks_Licences (ID_Licence, ID_Skupina, Mnozstvi, Cena_MJ, Cena_MJ_PoSleve, Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, Cena_Celkem_PoSleve, Cena_Celkem_PoSleve_Cizi, DPHSazba, InvoiceFrom) " &
+            "VALUES (@P0, @P1, 1, 1210, 1210, 1210, 1210, 1210, 1210, 21, @P2)", L, Produkt, DateTime.Today.AddDays(-1))
+        MainWindow.RunModule("KONTAKTY_LICENCE")
+        Dim F = Application.OpenForms.OfType(Of frmLicenceManager).Last
+        Dim Grd = Find(Of Core.IxleZaGrid)(F, "Grd")
+        Grd.Selected.Rows.Clear()
+        Rows(Grd, "ID", L).Single.Selected = True
+        Dim Shown As New List(Of String)
+        Dialogs(Sub() ClickTool(Toolbar(F, "UltraToolbarsManager1"), "Run"), Sub(d) Shown.Add(d.Text))
+        Assert.Empty(Shown)
+        Assert.Equal("1|1210|1210.00", Sql("SELECT convert(nvarchar(10), count(*)) + '|' + convert(nvarchar(20), sum(I.Cena_Celkem_PoSleve)) + '|' + convert(nvarchar(20), max(D.Castka_Zaklad)) " &
+                                        "FROM DOKLADY D JOIN DOKLADY_Polozky I ON I.ID_Doklad=D.ID WHERE D.ID_Kontakt=@P0 AND I.ID_Produkt=@P1 AND I.Mnozstvi_Vydej=1", P, Produkt) & "")
     End Sub
 
     <Fact>

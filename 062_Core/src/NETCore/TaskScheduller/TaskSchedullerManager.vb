@@ -1,7 +1,8 @@
 Namespace NETCore.TaskScheduller
 ''' <summary>
 ''' Spousteni naplanovanych uloh (GLOBAL_Tasks) rucne: podle IDTaskType spusti ulohu, kterou
-''' sestaveni obsahuje; ostatni typy (fakturace licenci, EDI) zde obsluhu nemaji a oznami to.
+''' sestaveni obsahuje; fakturaci licenci (typ 110) spusti TI_Licence;
+''' ostatni typy (EDI) zde obsluhu nemaji a oznami to.
 ''' </summary>
 Public Class TaskSchedullerManager
     Public Const TypSupplierPriceStatistics As Integer = 120
@@ -17,6 +18,8 @@ Public Class TaskSchedullerManager
         End Try
         If Typ = TypSupplierPriceStatistics Then
             Call New TI_SupplierPriceStatistics().RunTask()
+        ElseIf Typ = enums_TypyUkolu.tt_Licence Then
+            Call New TI_Licence().RunTask(ID)
         ElseIf Not Silent Then
             Ixleza.Controls.UI.MsgboxTranslated("Úloha typu " & Typ & " se v tomto sestavení nespouští.", MsgBoxStyle.Information)
         End If
