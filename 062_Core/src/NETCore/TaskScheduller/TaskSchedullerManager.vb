@@ -1,7 +1,8 @@
 Namespace NETCore.TaskScheduller
 ''' <summary>
 ''' Spousteni naplanovanych uloh (GLOBAL_Tasks) rucne: podle IDTaskType spusti ulohu, kterou
-''' sestaveni obsahuje; ostatni typy (fakturace licenci) zde obsluhu nemaji a oznami to.
+''' sestaveni obsahuje (automat EDI typu 5 TI_EDIAutomatedImport, fakturaci licenci typu 110 TI_Licence);
+''' ostatni typy zde obsluhu nemaji a oznami to.
 ''' </summary>
 Public Class TaskSchedullerManager
     Public Const TypSupplierPriceStatistics As Integer = 120
@@ -19,6 +20,8 @@ Public Class TaskSchedullerManager
             Call New TI_SupplierPriceStatistics().RunTask()
         ElseIf Typ = TI_EDIAutomatedImport.Typ Then
             Call New TI_EDIAutomatedImport().RunTask(ID)
+        ElseIf Typ = enums_TypyUkolu.tt_Licence Then
+            Call New TI_Licence().RunTask(ID)
         ElseIf Not Silent Then
             Ixleza.Controls.UI.MsgboxTranslated("Úloha typu " & Typ & " se v tomto sestavení nespouští.", MsgBoxStyle.Information)
         End If
