@@ -171,7 +171,7 @@ ALTER TABLE DOKLADY ADD
     Castka_DPH float NULL,
     KonstantniSymbol nvarchar(20) NULL,
     Je_Uhrazeno int NULL,
-    StornoDoklad int NULL,
+    StornoDoklad int NULL DEFAULT 0,
     ID_Pohledavka int NULL,
     Podpis_LEVEL6 int NULL
 GO

@@ -194,7 +194,7 @@ Public Class DokladyVydaneTests
             Najit(F, "T052E-5")
             Nastroj(F, "CreateStornoDoklad")
         End Using
-        Dim Storno = CInt(Value("SELECT max(ID) FROM DOKLADY WHERE StornoDoklad=@ID", ID))
+        Dim Storno = CInt(Value("SELECT max(ID) FROM DOKLADY WHERE ID_OriginDocument=@ID AND StornoDoklad=1", ID))
         Assert.True(Storno > ID)
         Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID=@ID", Storno)))
         Assert.Equal(-250.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", Storno)))

@@ -188,8 +188,9 @@ Public Class EDITests
         Value("UPDATE DOKLADY SET Datum='20260715' WHERE ID=@ID", ID)
         Dim FileName = TempFile(".csv")
         Export(IxleZa.EDI.Export.ExportType.SymfoniaVydaneDokladyCSV, New Date(2026, 7, 1), New Date(2026, 7, 31), FileName, Function() File.ReadAllLines(FileName).Count(Function(l) l.Contains("EDITEST9")) = 3)
-        ' The invoice's line (363 in total), then its VAT row's tax and base lines: amount, amount in the currency, currency, rate, VAT rate.
+        ' The invoice's line (an invoice, FW, of 363 in total), then its VAT row's tax and base lines: amount, amount in the currency, currency, rate, VAT rate.
         Dim Lines = File.ReadAllLines(FileName).Where(Function(l) l.Contains("EDITEST9")).ToList
+        Assert.Contains("|FW|", Lines(0))
         Assert.Contains("|363|363|CZK|1|", Lines(0))
         Assert.Contains("|63|63|CZK|1|21|", Lines(1))
         Assert.Contains("|300|300|CZK|1|21|", Lines(2))

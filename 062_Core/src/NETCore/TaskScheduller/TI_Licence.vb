@@ -4,9 +4,7 @@ Namespace NETCore.TaskScheduller
 ''' (LIC_IDPartner) v mene licence (LIC_IDMena) s jejimi polozkami (GLOBAL_Tasks_Licences), ktere jsou
 ''' k fakturaci, jak je 046 ctlLicenceItems oznacuje (InvoiceFrom uz nastal, InvoiceTo ne). S
 ''' LIC_AddPeriodInfo nese kazda polozka obdobi druhu LIC_AddPeriodInfoType (1 den, 2 tyden, 3 mesic,
-''' 4 ctvrtleti, 5 pololeti, 6 rok), do nehoz dnesek patri. Fakturovane polozce se InvoiceFrom posune
-''' na den po tomto obdobi (bez druhu obdobi na zitrek): do te doby neni k fakturaci, a dokud InvoiceTo
-''' neprojde, dal se v 046 pocita mezi platne. Pak fakturu vytiskne (LIC_AutoPrint: tiskopis 1 a 2
+''' 4 ctvrtleti, 5 pololeti, 6 rok), do nehoz dnesek patri. Pak fakturu vytiskne (LIC_AutoPrint: tiskopis 1 a 2
 ''' s kopiemi na virtualni tiskarnu LIC_AutoPrintStation) a posle e-mailem (LIC_AutoSendEmail);
 ''' tiskopis -1 je globalni nastaveni (zakladni tiskopis vydane faktury).
 ''' </summary>
@@ -40,7 +38,6 @@ Public Class TI_Licence
             Database.Execute("UPDATE DOKLADY_Polozky SET Cena_MJ=@Cena, Cena_MJ_PoSleve=@PoSleve, DPHSazba=@Sazba, ID_DPH=@IDSazba, Kurz=@Kurz WHERE ID=@ID", "@Cena", Database.cSysnum(P("Cena_MJ") & ""),
                              "@PoSleve", Database.cSysnum(P("Cena_MJ_PoSleve") & ""), "@Sazba", Database.cSysnum(P("DPHSazba") & ""), "@IDSazba", P("ID_DPH"), "@Kurz", P("Kurz"), "@ID", IDPolozka)
             Doklady.Vydane.Polozka.PrepocetCastekPolozky(IDPolozka, False)
-            Database.Execute("UPDATE GLOBAL_Tasks_Licences SET InvoiceFrom=@Dalsi WHERE ID=@ID", "@Dalsi", Dalsi, "@ID", P("ID"))
         Next
         Doklady.Vydane.Doklad.PrepocetDokladu(IDDoklad)
 

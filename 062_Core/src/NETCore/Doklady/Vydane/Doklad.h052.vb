@@ -50,9 +50,9 @@ Partial Public Class Doklad
         Return Val(Sloupec(ID, "Je_Storno", 0)) = 1
     End Function
 
-    ''' <summary>Doklad je storno dokladem jineho dokladu (DOKLADY.StornoDoklad odkazuje na stornovany doklad).</summary>
+    ''' <summary>Doklad je storno dokladem jineho dokladu (DOKLADY.StornoDoklad = 1, stornovany doklad v ID_OriginDocument).</summary>
     Public Shared Function StornoDocument(ByVal ID As Integer) As Boolean
-        Return Val(Sloupec(ID, "StornoDoklad", 0)) > 0
+        Return Val(Sloupec(ID, "StornoDoklad", 0)) = 1
     End Function
 
     ''' <summary>Vsechny polozky dokladu jsou na skladovem dokladu (vydejce); doklad bez polozek je zapsany.</summary>
@@ -166,7 +166,7 @@ Partial Public Class Doklad
     ''' <summary>
     ''' Kopie vydaneho dokladu ID jako novy doklad druhu Druh (dnesni datum, splatnost, DUZP a ucetni
     ''' obdobi jako Create, uzivatel a stredisko relace): s Negate se polozky zapisi zaporne (dobropis,
-    ''' storno doklad), se Storno je nova kopie storno dokladem dokladu ID (StornoDoklad), s Polozky se
+    ''' storno doklad), se Storno je nova kopie storno dokladem dokladu ID (StornoDoklad 1, jinak 0), s Polozky se
     ''' kopiruji polozky (s odkazem na puvodni polozku), s Adresy adresy odberatele a prijemce, s
     ''' Poznamka poznamka. Vraci ID noveho dokladu.
     ''' </summary>
@@ -180,7 +180,7 @@ Partial Public Class Doklad
             cm.Parameters.AddWithValue("@Stredisko", Session.IDStredisko)
             cm.Parameters.AddWithValue("@Sklad", Session.IDSklad)
             cm.Parameters.AddWithValue("@Uzivatel", CurrentConnection.mdCurrent.User.ID)
-            cm.Parameters.AddWithValue("@Storno", If(Storno, ID, -1))
+            cm.Parameters.AddWithValue("@Storno", If(Storno, 1, 0))
             cm.Parameters.AddWithValue("@ID", ID)
             NoveID = CInt(Val(cm.ExecuteScalar & ""))
         Finally

@@ -14,9 +14,9 @@ Partial Public Class Doklad
         Return CInt(Val(Udaj("SELECT isnull(ID_Provereni,0) FROM DOKLADY WHERE ID=@ID", ID) & ""))
     End Function
 
-    ''' <summary>K dokladu je vystaven stornovaci doklad (doklad s ID_OriginDocument = ID a StornoDoklad).</summary>
+    ''' <summary>K dokladu je vystaven stornovaci doklad (doklad s ID_OriginDocument = ID a StornoDoklad = 1).</summary>
     Public Shared Function HasStorno(ByVal ID As Integer) As Boolean
-        Return Val(Udaj("SELECT count(*) FROM DOKLADY WHERE ID_OriginDocument=@ID AND isnull(StornoDoklad,0)<>0", ID) & "") > 0
+        Return Val(Udaj("SELECT count(*) FROM DOKLADY WHERE ID_OriginDocument=@ID AND isnull(StornoDoklad,0)=1", ID) & "") > 0
     End Function
 
     ''' <summary>K dokladu je vystaven dobropis (doklad druhu 8 s ID_OriginDocument = ID).</summary>

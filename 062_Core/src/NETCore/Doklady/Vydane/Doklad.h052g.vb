@@ -20,9 +20,9 @@ Partial Public Class Doklad
         End Set
     End Property
 
-    ''' <summary>Doklad, ktery storno doklad ID stornuje (DOKLADY.StornoDoklad); -1, neni-li ID storno doklad.</summary>
+    ''' <summary>Doklad, ktery storno doklad ID stornuje (DOKLADY.ID_OriginDocument); -1, neni-li ID storno doklad.</summary>
     Public Shared Function StornoDocument_IDOrigin(ByVal ID As Integer) As Integer
-        Dim v As Integer = CInt(Val(Sloupec(ID, "StornoDoklad", -1) & ""))
+        Dim v As Integer = If(StornoDocument(ID), CInt(Val(Sloupec(ID, "ID_OriginDocument", -1) & "")), -1)
         Return If(v > 0, v, -1)
     End Function
 
