@@ -258,6 +258,52 @@ Public Class EDIDodavateleTests
         Assert.Equal(8, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIDB'", Supplier)))
     End Sub
 
+#Region "The received documents' lists"
+    ''' <summary>Starts the GALLENEX service with a customer's login to it, makes our supplier the one of the GALLENEX service type and opens the list of the menu key; returns the list's control.</summary>
+    Private Function GallenexList(Of T As Control)(Key As String, Name As String) As T
+        GallenexWS.Server.Start(GallenexPort, Store)
+        Environment.SetEnvironmentVariable("IXLEZA_GALLENEX_URL", "http://127.0.0.1:" & GallenexPort & "/")
+        File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak8;heslo8;EDIONLINE zákazník")
+        Value("UPDATE SYSTEM_Kontakty SET OnlineWSType=5 WHERE ID=@ID", Supplier)
+        MainWindow.RunModule(Key)
+        Return Find(Of T)(Application.OpenForms.Cast(Of Form).Last(Function(f) f.Controls.Find(Name, True).Any), Name)
+    End Function
+
+    ''' <summary>The list's tool opens the import; the service's documents are fetched and imported in it, and it is closed.</summary>
+    Private Sub ImportFrom(List As Control, Tool As String)
+        Dialogy(Sub() Nastroj(List, Tool),
+                Sub(F)
+                    FetchAndImport(CType(F, Ixleza.Controls.IForm), Configuration("<Configuration GallenexLogin=""zak8"" GallenexPassword=""heslo8""/>"))
+                    F.DialogResult = DialogResult.Cancel
+                End Sub)
+    End Sub
+
+    ''' <summary>PRIJ_DOD_LIST's AddGallenexWS: the service's delivery note, imported, shows in the list of received delivery notes.</summary>
+    <Fact>
+    Public Sub Gallenex_DeliveryNoteImportedFromTheListShowsInIt()
+        Dim List = GallenexList(Of IxleZa.Prijem.Seznam_Doklady_DodaciListy)("PRIJ_DOD_LIST", "Seznam_Doklady_DodaciListy1")
+        Save("dodaci/DL2.xml", New Core.wsGallenex2.doklad With {.cislo = "EDIONLINE-DL2", .datum = Date.Today, .polozky = {
+             New Core.wsGallenex2.dokladPolozky With {.APMid = "SUP-100", .nazev = "Filtr", .pocetKs = 2, .cena = 300}}})
+        ImportFrom(List, "AddGallenexWS")
+        Nastroj(List, "Aktualizovat")
+        Dim Grid = Find(Of UltraGrid)(List, "Grd")
+        Cekej(Function() Grid.Rows.Cast(Of UltraGridRow).Any(Function(r) CStr(r.Cells("Cislo_Dokladu").Value) = "EDIONLINE-DL2"))
+    End Sub
+
+    ''' <summary>
+    ''' PRIJATE_DOKL_SEZNAM's AddGALLENEXWs, in Mono's Czech number data as the program runs: an
+    ''' invoice whose line names no brand (TecomDod) is imported.
+    ''' </summary>
+    <Fact>
+    Public Sub Gallenex_InvoiceWithALineWithoutBrandIsImported()
+        Dim List = GallenexList(Of IxleZa.Prijem.Seznam_Doklady)("PRIJATE_DOKL_SEZNAM", "Seznam_Doklady1")
+        Save("faktury/FA2.xml", New Core.wsGallenex2.doklad2 With {.cislo = "EDIONLINE-FA2", .datum = Date.Today, .polozky = {
+             New Core.wsGallenex2.dokladPolozky2 With {.APMid = "SUP-100", .pocetKs = 2, .cena = 1000, .TecomDod = ""}}})
+        MonoCulture(Sub() ImportFrom(List, "AddGALLENEXWs"))
+        Assert.Equal({Tuple.Create(Product, 2.0)}, Items("EDIONLINE-FA2"))
+    End Sub
+#End Region
+
 #Region "PCL: sending an order, the EDI automater"
     ''' <summary>
     ''' A supplier order (053) of our product under the supplier's codes, 4 pcs each, for a GALLENEX

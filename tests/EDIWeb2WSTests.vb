@@ -198,6 +198,35 @@ Public Class EDIWeb2WSTests
     End Function
 
     ''' <summary>
+    ''' PRIJATE_DOKL_SEZNAM's AddMP (ImportDokladyMP, for the supplier of the MotoProfil service type):
+    ''' the fetch logs in with the centre's fiks and customer number, and the service's invoice of
+    ''' today becomes a received invoice of our product.
+    ''' </summary>
+    <Fact>
+    Public Sub Motoprofil_InvoicesOfTheServiceAreImported()
+        Dim Conf = Motoprofil()
+        Value("UPDATE SYSTEM_Kontakty SET OnlineWSType=3 WHERE ID=@ID", Supplier)
+        Directory.CreateDirectory(Path.Combine(Store, "faktury"))
+        File.WriteAllLines(Path.Combine(Store, "faktury", "MPFA-1.txt"), {Date.Today.ToString("yyyy-MM-dd") & "|240", "|MP-100|M100|3|80|Filtr"})
+        MainWindow.RunModule("PRIJATE_DOKL_SEZNAM")
+        Dim List = Find(Of IxleZa.Prijem.Seznam_Doklady)(Application.OpenForms.OfType(Of IxleZa.Prijem.FrmPrijateDoklady).Last, "Seznam_Doklady1")
+        Dim Messages = ErrorBoxes(Sub() Nastroj(List, "AddMP"),
+                                  Sub(F)
+                                      Conf(CInt(Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboStredisko").Value))
+                                      Find(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(F, "dtDateFrom").Value = Date.Today.AddDays(-1)
+                                      Find(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(F, "dtDateTo").Value = Date.Today
+                                      Find(Of Ixleza.Controls.IStandardButton)(F, "btnGetEdiOnline").PerformClick()
+                                      For Each Row As Infragistics.Win.UltraWinGrid.UltraGridRow In Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(F, "grd").Rows
+                                          Row.Cells("Selected").Value = True
+                                      Next
+                                      Find(Of Ixleza.Controls.IStandardButton)(F, "btn_ImportStart").PerformClick()
+                                      F.DialogResult = DialogResult.Cancel
+                                  End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal({Tuple.Create(Product, 3.0)}, Items("MPFA-1"))
+    End Sub
+
+    ''' <summary>
     ''' ImportPrijDodListyMP: the service's delivery note of today becomes a received delivery note of
     ''' our product (its code in the minicross); its line priced "*" is left out.
     ''' </summary>

@@ -39,7 +39,7 @@ Public Class PartneriTests
         Value("DELETE FROM SYSTEM_Kontakty_Settings WHERE IDPartner" & Profily & "; DELETE FROM SYSTEM_Kontakty_SettingsOrder WHERE IDPartner" & Profily)
         Value("DELETE FROM SYSTEM_Kontakty_Settings_Profiles WHERE ProfileName LIKE N'Test 046%'")
         For Each t In {"SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID", "SYSTEM_Kontakty_CislaUctu WHERE KontaktID", "SYSTEM_Kontakty_Settings WHERE IDPartner", "SYSTEM_Kontakty_SettingsOrder WHERE IDPartner", "GLOBAL_Tasks WHERE LIC_IDPartner",
-                       "SYSTEM_Kontakty_BonusPoints WHERE ID_Partner", "SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner", "SYSTEM_Kontakty_CRM_Session WHERE IDKontakt", "SYSTEM_Kontakty_Indivceny WHERE ID_Kontakt"}
+                       "SYSTEM_Kontakty_BonusPoints WHERE ID_Partner", "SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner", "SYSTEM_Kontakty_CRM_Session WHERE IDKontakt", "SYSTEM_Kontakty_Indivceny WHERE ID_Kontakt", "SYSTEM_Kontakty_EDISettings WHERE IDPartner"}
             Value("DELETE FROM " & t & Ours)
         Next
         Value("DELETE FROM a_Ciselnik WHERE Val_1 LIKE N'Test 046%'")
@@ -380,6 +380,34 @@ Public Class PartneriTests
                                         End Sub, "BtnOK",
                                         Sub(f) Precteno.Add(Combo(f, "CboCenovaSkupina").Text)))
         Assert.Equal(New Object() {True, "21", True, "<základní>", "Velkoobchod"}, Precteno)
+    End Sub
+
+    ''' <summary>
+    ''' The card's EDI settings (btnEDI) for a GALLENEX supplier: its on-line configuration
+    ''' (btnEDIConfigOther, Core's ShowConfig) takes the login and password for a centre, and the
+    ''' service settings of that centre (OnlineWSConfiguration) hold them.
+    ''' </summary>
+    <Fact>
+    Public Sub KartaPartnera_OnlineServiceConfiguredForACentre()
+        Dim Karta = NovaKarta("Test 046 On-line")
+        Dim Stredisko = Core.NETCore.Strediska.UI.BranchList.Last
+        Assert.Empty(Okna(Sub() Klik(Find(Of Control)(Karta, "btnEDI")),
+                          Sub(f)
+                              If TypeOf f Is frmEDIConfig Then
+                                  Zaskrtnuto(f, "chkUseEDI").Checked = True
+                                  Combo(f, "cboEdiWSType").Value = Core.NETCore.EDI.EDIOnline.EdiWSTypes.gallenex
+                                  Klik(Find(Of Control)(f, "btnEDIConfigOther"))
+                                  f.Close()
+                                  Return
+                              End If
+                              Combo(f, "CboStredisko").Value = Stredisko
+                              Find(Of Control)(f, "GallenexLogin").Text = "zak046"
+                              Find(Of Control)(f, "GallenexPassword").Text = "heslo046"
+                              Klik(Find(Of Control)(f, "BtnOK"))
+                          End Sub))
+        Dim Nastaveni As New Core.NETCore.Partneri.Dodavatel.OnLine.OnlineConfiguration
+        Nastaveni.LoadFromXML(Core.NETCore.Partneri.Dodavatel.Dodavatel.OnlineWSConfiguration(CInt(Sql("SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy=N'Test 046 On-line'")), Stredisko))
+        Assert.Equal({"zak046", "heslo046"}, {Nastaveni.Value("GallenexLogin"), Nastaveni.Value("GallenexPassword")})
     End Sub
 
     ''' <summary>An individual price added on the card's prices (btnCeny, tab Ceník: Add_IndivCena) is listed among the partner's individual prices.</summary>

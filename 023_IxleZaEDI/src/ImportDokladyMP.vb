@@ -130,12 +130,12 @@ Public Class ImportDokladyMP
                 ' A missing attribute is ignored here; the service calls below then run with the
                 ' old value or Nothing.
                 Try
-                    fiks = doc.SelectSingleNode("Configuration").Attributes.Item(("fiks")).Value
+                    fiks = doc.SelectSingleNode("Configuration").Attributes("fiks").Value
                 Catch ex As Exception
 
                 End Try
                 Try
-                    nr_kontrahenta_motonet = doc.SelectSingleNode("Configuration").Attributes.Item(("nr_kontrahenta_motonet")).Value
+                    nr_kontrahenta_motonet = doc.SelectSingleNode("Configuration").Attributes("nr_kontrahenta_motonet").Value
                 Catch ex As Exception
 
                 End Try

@@ -29,7 +29,7 @@ Namespace NETCore.Doklady.Vydane.Enums
         Dodaci_list = 15
         DodaciListPrijaty = 15
         EDI = 20
-        EDI2015GALLENEX = 21
+        EDI2015GALLENEX = DodaciList
         ''' <summary>Druhy dokladu, ktere cte ucetnictvi (028, nastroje preuctovani); Factoring jako v 038.</summary>
         PrijateDoklady = 3
         PrijataPlatba = 4

@@ -37,12 +37,11 @@ Public Class UI
         Cbo.Value = CInt(Selected)
     End Sub
 
-    ''' <summary>
-    ''' Nastaveni pripojeni ke sluzbe dodavatele: sluzby dodavatelu jsou vnejsi servery, ktere
-    ''' tato instalace nema; okno to oznami.
-    ''' </summary>
+    ''' <summary>Nastaveni pripojeni ke sluzbe dodavatele pro stredisko partnera (frmOnlineWSConfig).</summary>
     Public Shared Sub ShowConfig(ByVal Supplier As Suppliers, ByVal IDPartner As Integer, ByVal IDStredisko As Integer)
-        Ixleza.Controls.UI.MsgboxTranslated(Ixleza.Controls.TSaver.TranslateObject("On-line služba dodavatele není v této instalaci k dispozici.") & " (" & Supplier.ToString & ")", MsgBoxStyle.Information, Nothing, "")
+        Using f As New frmOnlineWSConfig(Supplier, IDPartner, IDStredisko)
+            f.ShowDialog()
+        End Using
     End Sub
 
 End Class
