@@ -16,11 +16,11 @@ Public Module TestHelpers
         Return CType(c.Controls.Find(Name, True).First(), T)
     End Function
 
-    ''' <summary>A started timer that closes each message box the screens show and adds its text to Messages.</summary>
-    Public Function CloseBoxes(Messages As List(Of String)) As Timer
+    ''' <summary>A started timer that closes each message box the screens show (other than the dialog Except) and adds its text to Messages.</summary>
+    Public Function CloseBoxes(Messages As List(Of String), Optional Except As Form = Nothing) As Timer
         Dim Tick As New Timer With {.Interval = 100}
         AddHandler Tick.Tick, Sub()
-                                  Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                  Dim Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso x IsNot Except)
                                   If Dlg Is Nothing Then Return
                                   Dim Text = Dlg.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                   Messages.Add(If(Text Is Nothing, Dlg.Text, CStr(Text.GetValue(Dlg))))
