@@ -22,14 +22,14 @@ Public Class TI_Licence
             Database.Execute("UPDATE DOKLADY SET ID_Mena_Cizi=@Mena, Je_Zahranicni=1, Kurz=@Kurz, Kurz2=@Kurz2 WHERE ID=@ID", "@Mena", IDMena, "@Kurz", 1 / Kurz, "@Kurz2", Kurz, "@ID", IDDoklad)
         End If
         Dim Typ As Integer = CInt(Val(L("LIC_AddPeriodInfoType") & ""))
-        Dim Od As Date = Today, Dalsi As Date = Today.AddDays(1)
+        Dim Od As Date = Today, DoDne As Date = Today
         Select Case Typ
-            Case 2 : Od = Today.AddDays(-((Today.DayOfWeek + 6) Mod 7)) : Dalsi = Od.AddDays(7)
+            Case 2 : Od = Today.AddDays(-((Today.DayOfWeek + 6) Mod 7)) : DoDne = Od.AddDays(6)
             Case 3 To 6
                 Dim Mesicu As Integer = {1, 3, 6, 12}(Typ - 3)
-                Od = New Date(Today.Year, (Today.Month - 1) \ Mesicu * Mesicu + 1, 1) : Dalsi = Od.AddMonths(Mesicu)
+                Od = New Date(Today.Year, (Today.Month - 1) \ Mesicu * Mesicu + 1, 1) : DoDne = Od.AddMonths(Mesicu).AddDays(-1)
         End Select
-        Dim Obdobi As String = If(Val(L("LIC_AddPeriodInfo") & "") = 1, "Období: " & Format(Od, "dd.MM.yyyy") & " - " & Format(Dalsi.AddDays(-1), "dd.MM.yyyy"), "")
+        Dim Obdobi As String = If(Val(L("LIC_AddPeriodInfo") & "") = 1, "Období: " & Format(Od, "dd.MM.yyyy") & " - " & Format(DoDne, "dd.MM.yyyy"), "")
         For Each P As DataRow In Polozky.Rows
             ' Ceny v mene licence (_Cizi) i v hlavni mene a sazba DPH jsou ceny polozky licence (046 ctlLicencePrice).
             Dim IDPolozka As Integer = Doklady.Vydane.Polozka.CreateItemOtherCurrency(Session, IDDoklad, CInt(Val(P("ID_Skupina") & "")), -1, CInt(Val(P("ID_MJednotka") & "")), Database.cSysnum(P("Mnozstvi") & ""),
