@@ -593,12 +593,15 @@ Public Class PartneriTests
         Assert.Equal("Servis ložisek 2027|-1|-1|-1", Sql("SELECT Popis + '|' + convert(nvarchar(10), LIC_AutoPrintIDReport1) + '|' + convert(nvarchar(10), LIC_AutoPrintIDReport2) + '|' + convert(nvarchar(10), LIC_AutoSendEmailIDReport) FROM GLOBAL_Tasks WHERE LIC_IDPartner=@P0", P) & "")
     End Sub
 
-    ''' <summary>A licence run from the licence list (Spustit) invoices its partner the line that is due.</summary>
+    ''' <summary>
+    ''' A licence run from the licence list (Spustit) invoices its partner the line that is due; its e-mail with the
+    ''' global report (-1) and no base report set is left out with no error, as its print is.
+    ''' </summary>
     <Fact>
     Public Sub Licence_RunMakesItsInvoiceWithTheLicenceLine()
         Dim P = NewPartner("Test 046 Ložiska")
         Dim Produkt = CInt(Sql("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T046C', 2); SELECT SCOPE_IDENTITY()"))
-        Dim L = CInt(Sql("INSERT INTO GLOBAL_Tasks (Popis, IDTaskType, LIC_IDPartner, LIC_IDMena, Active) VALUES (N'Licence S14 ložiska', 110, @P0, @P1, 1); SELECT SCOPE_IDENTITY()", P, Core.Setting.SettingForMenaKurz.HlavniObchodniMena))
+        Dim L = CInt(Sql("INSERT INTO GLOBAL_Tasks (Popis, IDTaskType, LIC_IDPartner, LIC_IDMena, Active, LIC_AutoSendEmail, LIC_AutoSendEmailIDReport, LIC_AutoSendEmailAddr) VALUES (N'Licence S14 ložiska', 110, @P0, @P1, 1, 1, -1, 'faktury@loziska.cz'); SELECT SCOPE_IDENTITY()", P, Core.Setting.SettingForMenaKurz.HlavniObchodniMena))
         Sql("INSERT INTO GLOBAL_Tasks_Licences (ID_Licence, ID_Skupina, Mnozstvi, Cena_MJ, Cena_MJ_PoSleve, Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, Cena_Celkem_PoSleve, Cena_Celkem_PoSleve_Cizi, DPHSazba, InvoiceFrom) " &
             "VALUES (@P0, @P1, 1, 1210, 1210, 1210, 1210, 1210, 1210, 21, @P2)", L, Produkt, DateTime.Today.AddDays(-1))
         MainWindow.RunModule("KONTAKTY_LICENCE")

@@ -6,7 +6,7 @@ Namespace NETCore.TaskScheduller
 ''' LIC_AddPeriodInfo nese kazda polozka obdobi druhu LIC_AddPeriodInfoType (1 den, 2 tyden, 3 mesic,
 ''' 4 ctvrtleti, 5 pololeti, 6 rok), do nehoz dnesek patri. Pak fakturu vytiskne (LIC_AutoPrint: tiskopis 1 a 2
 ''' s kopiemi na virtualni tiskarnu LIC_AutoPrintStation) a posle e-mailem (LIC_AutoSendEmail);
-''' tiskopis -1 je globalni nastaveni (zakladni tiskopis vydane faktury).
+''' tiskopis -1 je globalni nastaveni (zakladni tiskopis vydane faktury); bez tiskopisu se netiskne ani neposila.
 ''' </summary>
 Public Class TI_Licence
     Public Sub RunTask(ByVal ID As Integer)
@@ -50,10 +50,11 @@ Public Class TI_Licence
                                                                                       Global.Core.Printing.Enums.QryType.VydanaFaktura, Trim(L("LIC_AutoPrintStation") & ""))
             Next
         End If
-        If Val(L("LIC_AutoSendEmail") & "") = 1 AndAlso Trim(L("LIC_AutoSendEmailAddr") & "") <> "" Then
+        Dim Mail As Integer = CInt(Val(L("LIC_AutoSendEmailIDReport") & ""))
+        If Mail < 1 Then Mail = Faktura
+        If Val(L("LIC_AutoSendEmail") & "") = 1 AndAlso Trim(L("LIC_AutoSendEmailAddr") & "") <> "" AndAlso Mail > 0 Then
             ' Priloha jako u tisku faktury (052 Tisk_Faktura): PDF tiskopisu, po odeslani smazane.
-            Dim IDReport As Integer = CInt(Val(L("LIC_AutoSendEmailIDReport") & ""))
-            Dim PDF As String = Global.Core.Printing.Print.CreatePDF(If(IDReport > 0, IDReport, Faktura), IDDoklad, , , , , Global.Core.Printing.Enums.QryType.qryPDF, "Faktura_" & Doklady.Vydane.Doklad.CisloDokladu(IDDoklad))
+            Dim PDF As String = Global.Core.Printing.Print.CreatePDF(Mail, IDDoklad, , , , , Global.Core.Printing.Enums.QryType.qryPDF, "Faktura_" & Doklady.Vydane.Doklad.CisloDokladu(IDDoklad))
             Doklady.Vydane.Doklad.SentByEmail(IDDoklad) = Communication.Email.MailServices.sendmail(Global.Core.Settings.System.Email.SMTPSetting, Trim(L("LIC_AutoSendEmailAddr") & ""), L("LIC_AutoSendEmailSubject") & "", L("LIC_AutoSendEmailBody") & "", PDF)
             If System.IO.File.Exists(PDF) Then System.IO.File.Delete(PDF)
         End If
