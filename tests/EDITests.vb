@@ -214,6 +214,38 @@ Public Class EDITests
     End Sub
 
     ''' <summary>
+    ''' Pohoda's received documents: a received invoice made in 009 (frmAddDoklad, as PCLDoklady adds one) for a
+    ''' domestic supplier without a currency of its own, with an item of 2 x 150 at 21 % typed in its editor, is
+    ''' written in the home currency with its VAT row, not as a foreign-currency one with an empty currency.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportToOtherIS_PohodaWritesAReceivedInvoiceMadeIn009InTheHomeCurrency()
+        Dim IDPartner = Partner()
+        Value("UPDATE SYSTEM_Kontakty SET ID_Mena=NULL WHERE ID=@ID", IDPartner)
+        Core.NETCore.Doklady.Prijate.Doklad.SetNew(IxleZa.Prijem.PCLDoklady.GetNew)
+        Dim ID As Integer = -1
+        Dim Texty = Dialogy(Sub() ID = Core.NETCore.Doklady.Prijate.Doklad.GetNew.Add(Core.NETCore.Doklady.Vydane.Enums.TypyPrijatychFaktur.Fakura, IDPartner),
+                            Sub(Dlg)
+                                Find(Of UltraComboEditor)(Dlg, "CboDruhDokladu").Value = 1
+                                Find(Of Ixleza.Controls.ITextEditor)(Dlg, "TxtCisloDokladu").Text = "EDITEST11"
+                                DirectCast(Dlg, Ixleza.Controls.NForm).ConfirmDialog()
+                            End Sub,
+                            Sub(Editor)
+                                Dim Polozky = Find(Of IxleZa.Prijem.AX_Prijem_Polozky)(Editor, "AX_Prijem_Polozky1")
+                                Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(Polozky, "Grd").ContextMenuStrip.Items("mnPridat_7").PerformClick()
+                                Klik(Find(Of Control)(Editor, "BtnOK"))
+                            End Sub,
+                            AddressOf PrijemPrijateDokladyTests.PolozkaLoziska)
+        Assert.True(ID > 0, String.Join(" | ", Texty))
+        Dim FileName = TempFile(".xml")
+        Export(IxleZa.EDI.Export.ExportType.PohodaPrijateDokladyXML, Now.Date, Now.Date, FileName, Function() File.ReadAllText(FileName).Contains("</dat:dataPack>"))
+        Dim Faktura = XDocument.Load(FileName).Descendants.Single(Function(x) x.Name.LocalName = "originalDocument" AndAlso x.Value = "EDITEST11").Parent.Parent
+        Dim Souhrn = Faktura.Elements.Single(Function(x) x.Name.LocalName = "invoiceSummary")
+        Assert.Equal({"homeCurrency"}, Souhrn.Elements.Select(Function(x) x.Name.LocalName))
+        Assert.Equal({"300", "63"}, {"priceHigh", "priceHighVAT"}.Select(Function(n) Souhrn.Descendants.Single(Function(x) x.Name.LocalName = n).Value))
+    End Sub
+
+    ''' <summary>
     ''' ExportToOtherIS from the main window, with no export type saved: the window opens on its default
     ''' (Helios Orange), and its buttons follow it (that system's export takes no file).
     ''' </summary>

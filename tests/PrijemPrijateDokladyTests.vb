@@ -50,6 +50,17 @@ Public Class PrijemPrijateDokladyTests
         Return R
     End Function
 
+    ''' <summary>An item of 2 x 150 at 21 %, typed in its dialog (Polozka); leaving the price works it out.</summary>
+    Friend Shared Sub PolozkaLoziska(Polozka As Form)
+        Find(Of Control)(Polozka, "CboSluzba").Text = "Ložiska"
+        Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Polozka, "cboSazbaDPH").Value = 1
+        Find(Of Ixleza.Controls.INumericEditor)(Polozka, "nmeMnozstvi").Value = 2
+        Dim Cena = Find(Of Ixleza.Controls.INumericEditor)(Polozka, "nm_Cena_MJ_Cizi")
+        Cena.Value = 150
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Cena, {EventArgs.Empty})
+        Klik(Find(Of Control)(Polozka, "BtnOK"))
+    End Sub
+
     <Fact>
     Public Sub PRIJATE_DOKL_SEZNAM_InvoiceMadeSavedReopenedAndListed()
         Dim ID As Integer = -1
@@ -69,16 +80,7 @@ Public Class PrijemPrijateDokladyTests
                                 Castky = String.Join(" ", {"nm_BezDPH", "nm_DPH", "nm_sDPH", "nm_Celkem"}.Select(Function(n) Trim(Find(Of Control)(Editor, n).Text)))
                                 Klik(Find(Of Control)(Editor, "BtnOK"))
                             End Sub,
-                            Sub(Polozka)
-                                ' An item of 2 x 150 at 21 %, typed in its dialog; leaving the price works it out.
-                                Find(Of Control)(Polozka, "CboSluzba").Text = "Ložiska"
-                                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Polozka, "cboSazbaDPH").Value = 1
-                                Find(Of Ixleza.Controls.INumericEditor)(Polozka, "nmeMnozstvi").Value = 2
-                                Dim Cena = Find(Of Ixleza.Controls.INumericEditor)(Polozka, "nm_Cena_MJ_Cizi")
-                                Cena.Value = 150
-                                GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Cena, {EventArgs.Empty})
-                                Klik(Find(Of Control)(Polozka, "BtnOK"))
-                            End Sub)
+                            AddressOf PolozkaLoziska)
         Assert.True(ID > 0, String.Join(" | ", Texty))
         Assert.Equal("300,00 63,00 363,00 363,00", Castky)
         Assert.Equal("FA-009-1", Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", ID).ToString)

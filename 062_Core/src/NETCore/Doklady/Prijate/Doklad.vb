@@ -24,19 +24,21 @@ Public Class Doklad
 
     ''' <summary>
     ''' Zalozi prijaty doklad (DOKLADY, typ prijate) druhu Druh od dodavatele IDKontakt s cislem,
-    ''' daty, uctovacim obdobim a menou (zahranicni, bez DPH, zavazek mimo IS) a s internim cislem z rady
-    ''' jeho druhu (NoveCisloInterni); vraci jeho ID.
+    ''' daty, uctovacim obdobim (zahranicni, bez DPH, zavazek mimo IS), v hlavni obchodni mene (ID_Mena)
+    ''' s menou dokladu IDMena (ID_Mena_Cizi; bez ni, -1, hlavni) a s internim cislem z rady jeho druhu
+    ''' (NoveCisloInterni); vraci jeho ID.
     ''' </summary>
     Public Shared Function Create(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal Druh As Vydane.Enums.Druhy, ByVal IDKontakt As Integer, ByVal IDPrijemce As Integer, ByVal IDStredisko As Integer,
                                   ByVal Cislo As String, ByVal Datum As Date, ByVal DatumSplatnosti As Date, ByVal DatumZdanPlneni As Date, ByVal DatumPrijeti As Date, ByVal Zahranicni As Boolean,
                                   ByVal BezDPH As Boolean, ByVal MimoIS As Boolean, ByVal Rok As Integer, ByVal Mesic As Integer, ByVal IDMena As Integer, ByVal Kurz As Double, ByVal Kurz2 As Double) As Integer
         Dim cm As New SqlCommand("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, ID_Prijemce, ID_Stredisko, ID_Sklad, ID_Uzivatel, Cislo_Dokladu, Datum, Datum_Splatnost, Datum_ZdanPlneni, Datum_Prijeti, " &
-                                 "Je_Uhrazeno, Je_Zahranicni, Je_Zahranicni_BezDPH, Je_Storno, Je_MimoIS, UCT_Rok, UCT_Mesic, ID_Mena, Kurz, Kurz2, Castka_Celkem) VALUES (@Typ, @Druh, @Kontakt, @Prijemce, @Stredisko, @Sklad, @Uzivatel, @Cislo, @Datum, @Splatnost, " &
-                                 "@Zdan, @Prijeti, 0, @Zahranicni, @BezDPH, 0, @MimoIS, @Rok, @Mesic, @Mena, @Kurz, @Kurz2, 0) SELECT SCOPE_IDENTITY()", Database.Connection)
+                                 "Je_Uhrazeno, Je_Zahranicni, Je_Zahranicni_BezDPH, Je_Storno, Je_MimoIS, UCT_Rok, UCT_Mesic, ID_Mena, ID_Mena_Cizi, Kurz, Kurz2, Castka_Celkem) VALUES (@Typ, @Druh, @Kontakt, @Prijemce, @Stredisko, @Sklad, @Uzivatel, @Cislo, @Datum, @Splatnost, " &
+                                 "@Zdan, @Prijeti, 0, @Zahranicni, @BezDPH, 0, @MimoIS, @Rok, @Mesic, @Mena, @MenaCizi, @Kurz, @Kurz2, 0) SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
             Dim p() As Object = {"@Typ", CInt(Vydane.Enums.Typy.Prijate), "@Druh", CInt(Druh), "@Kontakt", IDKontakt, "@Prijemce", IDPrijemce, "@Stredisko", IDStredisko, "@Sklad", Session.IDSklad,
                                  "@Uzivatel", CurrentConnection.mdCurrent.User.ID, "@Cislo", Cislo & "", "@Datum", Datum, "@Splatnost", DatumSplatnosti, "@Zdan", DatumZdanPlneni, "@Prijeti", DatumPrijeti,
-                                 "@Zahranicni", If(Zahranicni, 1, 0), "@BezDPH", If(BezDPH, 1, 0), "@MimoIS", If(MimoIS, 1, 0), "@Rok", Rok, "@Mesic", Mesic, "@Mena", IDMena, "@Kurz", Kurz, "@Kurz2", Kurz2}
+                                 "@Zahranicni", If(Zahranicni, 1, 0), "@BezDPH", If(BezDPH, 1, 0), "@MimoIS", If(MimoIS, 1, 0), "@Rok", Rok, "@Mesic", Mesic, "@Mena", Core.Setting.SettingForMenaKurz.HlavniObchodniMena,
+                                 "@MenaCizi", If(IDMena > 0, IDMena, Core.Setting.SettingForMenaKurz.HlavniObchodniMena), "@Kurz", Kurz, "@Kurz2", Kurz2}
             For i As Integer = 0 To p.Length - 1 Step 2
                 cm.Parameters.AddWithValue(CStr(p(i)), p(i + 1))
             Next
