@@ -242,14 +242,16 @@ Public Class EDIWeb2WSTests
     ''' <summary>
     ''' PRIJATE_DOKL_SEZNAM's AddMP (ImportDokladyMP, for the supplier of the MotoProfil service type):
     ''' the fetch logs in with the centre's fiks and customer number, and the service's invoice of
-    ''' today becomes a received invoice of our product.
+    ''' today becomes a received invoice of our product, its item with the product's VAT (21 %) in our
+    ''' currency and the document's, shown in the document's totals and VAT rows.
     ''' </summary>
     <Fact>
     Public Sub Motoprofil_InvoicesOfTheServiceAreImported()
         Dim Conf = Motoprofil()
         Value("UPDATE SYSTEM_Kontakty SET OnlineWSType=3 WHERE ID=@ID", Supplier)
+        Value("UPDATE SKLAD_Produkty SET ID_SazbaDPH=(SELECT ID FROM GLOBAL_DPH_Sazby WHERE IDKey=1) WHERE ID=@ID", Product)
         Directory.CreateDirectory(Path.Combine(Store, "faktury"))
-        File.WriteAllLines(Path.Combine(Store, "faktury", "MPFA-1.txt"), {Date.Today.ToString("yyyy-MM-dd") & "|240", "|MP-100|M100|3|80|Filtr"})
+        File.WriteAllLines(Path.Combine(Store, "faktury", "MPFA-1.txt"), {Date.Today.ToString("yyyy-MM-dd") & "|340", "|MP-100|M100|4|85|Filtr"})
         MainWindow.RunModule("PRIJATE_DOKL_SEZNAM")
         Dim List = Find(Of IxleZa.Prijem.Seznam_Doklady)(Application.OpenForms.OfType(Of IxleZa.Prijem.FrmPrijateDoklady).Last, "Seznam_Doklady1")
         Dim Messages = ErrorBoxes(Sub() Nastroj(List, "AddMP"),
@@ -265,7 +267,10 @@ Public Class EDIWeb2WSTests
                                       F.DialogResult = DialogResult.Cancel
                                   End Sub)
         Assert.Empty(Messages)
-        Assert.Equal({Tuple.Create(Product, 3.0)}, Items("MPFA-1"))
+        Assert.Equal({Tuple.Create(Product, 4.0)}, Items("MPFA-1"))
+        Dim Castky = Core.NETCore.Database.Tabulka("SELECT d.Castka_Zaklad, d.Castka_DPH, d.Castka_Zaklad_Cizi, d.Castka_DPH_Cizi, v.Sazba, v.Zaklad, v.Dan, v.Zaklad_Cizi, v.Dan_Cizi " &
+                                                    "FROM DOKLADY d JOIN DOKLADY_DPH v ON v.ID_Doklad=d.ID WHERE d.ID_Kontakt=@ID", "@ID", Supplier).Rows.Cast(Of DataRow).Single.ItemArray
+        Assert.Equal({340, 71.4, 340, 71.4, 21, 340, 71.4, 340, 71.4}, Castky.Select(Function(x) Math.Round(CDbl(x), 2)))
     End Sub
 
     ''' <summary>

@@ -16,8 +16,8 @@ Partial Public Class Doklad
     ''' </summary>
     Public Shared Function CreateItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal BezDPH As Boolean, ByVal Kurz As Double, ByVal Mnozstvi As Double,
                                       ByVal Kod As String, ByVal Text As String, ByVal Oznaceni As String, ByVal CenaMJ As Double, ByVal CenaCelkem As Double) As Integer
-        Dim ID As Integer = CreateItem(Session, IDDoklad, Enums.TypZobrazeniPolozek.Vse, BezDPH, CInt(Vydane.Enums.TypPolozky.Text), Mnozstvi, -1, Kod, Text, Oznaceni, CenaMJ, CenaCelkem, 0, 0, 0, Text, True)
-        Database.Execute("UPDATE DOKLADY_Polozky SET Cizi_Kod=@Kod WHERE ID=@ID", "@Kod", Kod & "", "@ID", ID)
+        Dim ID As Integer = CreateItem(Session, IDDoklad, Enums.TypZobrazeniPolozek.Vse, BezDPH, Kurz, Mnozstvi, -1, Kod, Text, Oznaceni, CenaMJ, CenaCelkem, 0, 0, 0, Text, True)
+        Database.Execute("UPDATE DOKLADY_Polozky SET Cizi_Kod=@Kod, ID_Typ=@Typ WHERE ID=@ID", "@Kod", Kod & "", "@Typ", CInt(Vydane.Enums.TypPolozky.Text), "@ID", ID)
         Return ID
     End Function
 End Class
