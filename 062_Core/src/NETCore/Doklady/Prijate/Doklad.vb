@@ -71,14 +71,15 @@ Public Class Doklad
     ''' <summary>
     ''' Prida na prijaty doklad IDDoklad polozku zbozi (produkt IDSkupina) v mnozstvi Mnozstvi s cenou za MJ
     ''' a celkem v mene dokladu, jak ji zapisuje editor polozky zbozi (009 Polozka_Zbozi): ceny v mene dokladu
-    ''' (_Cizi) a kurzem Kurz v nasi, sazbu DPH (s BezDPH zadnou; jinak SazbaDPH, je-li dana, jinak sazbu skupiny
-    ''' produktu, polozka bez produktu sazbu nove polozky) a DPH; vraci ID polozky.
+    ''' (_Cizi) a kurzem Kurz v nasi, sazbu DPH (s BezDPH zadnou; jinak sazbu skupiny produktu, polozka bez
+    ''' produktu sazbu nove polozky) a DPH; vraci ID polozky. Sleva, jak ji volajici predavaji (procenta a castky
+    ''' za MJ a celkem), se nezapisuje.
     ''' </summary>
     Public Shared Function CreateItem(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal IDDoklad As Integer, ByVal Zobrazeni As Enums.TypZobrazeniPolozek, ByVal BezDPH As Boolean, ByVal Kurz As Double,
                                       ByVal Mnozstvi As Double, ByVal IDSkupina As Integer, ByVal Kod As String, ByVal Nazev As String, ByVal Text As String, ByVal CenaMJ As Double, ByVal CenaCelkem As Double,
-                                      ByVal SazbaDPH As Double, ByVal CenaMJsDPH As Double, ByVal CenaCelkemsDPH As Double, Optional ByVal Poznamka As String = "", Optional ByVal Zpracovat As Boolean = True) As Integer
-        Dim IDSazba As Integer = If(BezDPH, -1, If(SazbaDPH <> 0, Accounting.VAT.UI.GetDPHIDByValue(SazbaDPH), If(IDSkupina > 0, Produkty.Skupina.DPHSazba(IDSkupina, -1).IDSazba, Core.Setting.SettingForSkladProdukty.KartaProduktuDPHSazba)))
-        Dim Sazba As Double = If(BezDPH, 0, If(SazbaDPH <> 0, SazbaDPH, Accounting.VAT.UI.GetDPHValue(IDSazba)))
+                                      ByVal SlevaProcenta As Double, ByVal SlevaMJ As Double, ByVal SlevaCelkem As Double, Optional ByVal Poznamka As String = "", Optional ByVal Zpracovat As Boolean = True) As Integer
+        Dim IDSazba As Integer = If(BezDPH, -1, If(IDSkupina > 0, Produkty.Skupina.DPHSazba(IDSkupina, -1).IDSazba, Core.Setting.SettingForSkladProdukty.KartaProduktuDPHSazba))
+        Dim Sazba As Double = If(BezDPH, 0, Accounting.VAT.UI.GetDPHValue(IDSazba))
         Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, Mnozstvi_Prijem, Cena_MJ, Cena_MJ_PoSleve, Cena_MJ_Nakupni, Cena_Celkem, Cena_Celkem_PoSleve, Poznamka, Kurz, " &
                                  "Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, Cena_Celkem_Cizi, Cena_Celkem_PoSleve_Cizi, DPHSazba, ID_DPH, Cena_MJ_DPH, Cena_Celkem_DPH, Cena_Celkem_DPH_Cizi) " &
                                  "VALUES (@Doklad, @Typ, @Produkt, @Mnozstvi, @Cena * @Kurz, @Cena * @Kurz, @Cena * @Kurz, @Celkem * @Kurz, @Celkem * @Kurz, @Poznamka, @Kurz, " &
