@@ -59,8 +59,8 @@ Public Class ImportZavazekPohledavka
             cm.Parameters.AddWithValue("@ICO", Trim(Udaje(1)))
             IDPartner = CInt(Val(cm.ExecuteScalar & ""))
             If IDPartner < 1 Then Return "partner s IČ " & Trim(Udaje(1)) & " neexistuje"
-            cm.CommandText = "INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, ID_Prijemce, ID_Stredisko, ID_Uzivatel, Cislo_Dokladu, Datum, Datum_ZdanPlneni, Datum_Splatnost, Castka, Castka_Celkem, Kurz2) " &
-                             "VALUES (@Typ, @Druh, @Partner, @Partner, @Stredisko, @Uzivatel, @Cislo, @Datum, @Datum, @Splatnost, @Castka, @Castka, 1)"
+            cm.CommandText = "INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, ID_Prijemce, ID_Stredisko, ID_Uzivatel, Cislo_Dokladu, Datum, Datum_ZdanPlneni, Datum_Splatnost, Castka, Castka_Celkem, ID_Mena, ID_Mena_Cizi, Kurz2) " &
+                             "VALUES (@Typ, @Druh, @Partner, @Partner, @Stredisko, @Uzivatel, @Cislo, @Datum, @Datum, @Splatnost, @Castka, @Castka, @Mena, @Mena, 1)"
             cm.Parameters.AddWithValue("@Typ", CInt(iDruh))
             cm.Parameters.AddWithValue("@Druh", CInt(Vydane.Enums.Druhy.Faktura))
             cm.Parameters.AddWithValue("@Partner", IDPartner)
@@ -70,6 +70,7 @@ Public Class ImportZavazekPohledavka
             cm.Parameters.AddWithValue("@Datum", Datum)
             cm.Parameters.AddWithValue("@Splatnost", Splatnost)
             cm.Parameters.AddWithValue("@Castka", Castka)
+            cm.Parameters.AddWithValue("@Mena", Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
             cm.ExecuteNonQuery()
         Finally
             Database.Close(cm)
