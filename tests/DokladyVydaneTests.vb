@@ -440,6 +440,36 @@ Public Class DokladyVydaneTests
     End Sub
 
     ''' <summary>
+    ''' The amounts panel's rate button (052 frmZmenaKurzu) in the invoice editor opened from the list:
+    ''' EUR at 25, accounting rate 25, keeping the main-currency amounts (the default), turns the invoice
+    ''' of 2 x 150 at 21 % into one in EUR at 25 with no error box: the item 6 EUR a unit, its 150 CZK
+    ''' kept, the invoice 363 CZK and 14,52 EUR.
+    ''' </summary>
+    <Fact>
+    Public Sub ZmenaKurzu_EURKeepsTheMainCurrencyAmounts()
+        Dim ID = Faktura("T052E-17", ProduktSDPH())
+        MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
+        Application.DoEvents()
+        Using F = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
+            Otevrit(F, Najit(F, "T052E-17"),
+                    Sub(Editor)
+                        Klik(Find(Of Control)(Find(Of IxleZa.Vydej.Rozpis_DPH)(Editor, "Rozpis_DPH1"), "UltraButton1"))
+                        Klik(Find(Of Control)(Editor, "BtnStorno"))
+                    End Sub,
+                    Sub(Dlg)
+                        Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cboMenaNova").Value = 2
+                        Find(Of Ixleza.Controls.INumericEditor)(Dlg, "nm_Kurz2").Value = 25
+                        Find(Of Ixleza.Controls.INumericEditor)(Dlg, "nm_Kurz_Ucetni2").Value = 25
+                        Klik(Find(Of Control)(Dlg, "BtnOK"))
+                    End Sub)
+        End Using
+        Assert.Empty(Shown)
+        Dim Cisla = Function(Zdroj As String, Sloupce As String()) Sloupce.Select(Function(c) Math.Round(CDbl(Value("SELECT " & c & " FROM " & Zdroj & "=@ID", ID)), 2))
+        Assert.Equal({2.0, 25.0, 25.0, 363.0, 14.52}, Cisla("DOKLADY WHERE ID", {"ID_Mena_Cizi", "Kurz2", "Kurz_Ucto2", "Castka", "Castka_Cizi"}))
+        Assert.Equal({150.0, 6.0}, Cisla("DOKLADY_Polozky WHERE ID_Doklad", {"Cena_MJ", "Cena_MJ_Cizi"}))
+    End Sub
+
+    ''' <summary>
     ''' The credit note's items tool AddEditor (frmVydejka_Editor, in the credit note opened from the
     ''' list) lists the customer's sold item of 2 ks at 150 (21 %); Přidat (mínusem, with the percentage)
     ''' copies it with its quantity and unit, the price changed by the percentage, and closing the tool

@@ -382,7 +382,14 @@ Public Class Rewriter
             ' SET a += x is SET a = a + x
             exprs.Add(If(Tok(eq).Text.Length = 2, cols.Last() & " " & Tok(eq).Text.Substring(0, 1) & " ", "") & Range(eq + 1, p(1)))
         Next
-        If fromAt < 0 Then
+        ' UPDATE t SET ... FROM others WHERE ...: a FROM that doesn't name t (only inside a subquery) is joined to t
+        ' by the WHERE, on SQL Server as in PostgreSQL's own form.
+        Dim named = False, d = 0
+        For j = fromAt + 1 To If(whereAt > fromAt, whereAt, Tl.Count) - 1
+            d += If(Tl(j).Text = "(", 1, If(Tl(j).Text = ")", -1, 0))
+            named = named OrElse (d = 0 AndAlso Tl(j).Kind <> TokKind.Str AndAlso String.Equals(Tl(j).Value, Tok(setAt - 1).Value, StringComparison.OrdinalIgnoreCase))
+        Next
+        If fromAt < 0 OrElse Not named Then
             Return "update " & Range(t0, setAt) & " set " & String.Join(", ", cols.Select(Function(c, n) c & " = " & exprs(n))) & " " & Range(setEnd, Tl.Count)
         End If
         ' UPDATE x SET ... FROM t x JOIN ... WHERE ...: the new values are worked out by the join, row by ctid.

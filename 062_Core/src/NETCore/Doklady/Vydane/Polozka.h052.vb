@@ -11,7 +11,7 @@ Partial Public Class Polozka
     Public Shared Function PrepocetPolozekKurzem(ByVal IDDoklad As Integer, ByVal Rezim As Integer, ByVal KurzNovy As Double) As Boolean
         If KurzNovy <= 0 Then Return False
         If Rezim <> 2 Then Return True
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET Cena_MJ=Cena_MJ * K.Pomer, Cena_MJ_PoSleve=Cena_MJ_PoSleve * K.Pomer, Cena_Celkem_PoSleve=Cena_Celkem_PoSleve * K.Pomer " &
+        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET Cena_MJ_Cizi=Cena_MJ_Cizi * K.Pomer, Cena_MJ_PoSleve_Cizi=Cena_MJ_PoSleve_Cizi * K.Pomer " &
                                  "FROM (SELECT CASE WHEN isnull(Kurz2,0)>0 THEN Kurz2 ELSE 1 END / @Kurz AS Pomer FROM DOKLADY WHERE ID=@ID) K WHERE ID_Doklad=@ID", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@Kurz", KurzNovy)
@@ -20,6 +20,7 @@ Partial Public Class Polozka
         Finally
             Database.Close(cm)
         End Try
+        PrepocetCastekPolozky(IDDoklad, False, "ID_Doklad")
         Doklad.PrepocetDokladu(IDDoklad)
         Return True
     End Function
