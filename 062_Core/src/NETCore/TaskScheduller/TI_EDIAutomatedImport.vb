@@ -4,8 +4,6 @@ Namespace NETCore.TaskScheduller
 ''' dodavatele EDI_IDPartner rozhranim EDI (EDIOnline) s nastavenim ze sloupcu EDI_*.
 ''' </summary>
 Public Class TI_EDIAutomatedImport
-    Public Const Typ As Integer = 5
-
     Public Function RunTask(ByVal ID As Integer) As Boolean
         Dim r As DataRow = Database.Tabulka("SELECT * FROM GLOBAL_Tasks WHERE ID=@ID", "@ID", ID).Rows(0)
         Dim Cislo = Function(Sloupec As String) CInt(Val(r(Sloupec) & ""))

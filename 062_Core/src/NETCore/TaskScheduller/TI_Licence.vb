@@ -42,16 +42,15 @@ Public Class TI_Licence
         Doklady.Vydane.Doklad.PrepocetDokladu(IDDoklad)
 
         Dim Faktura As Integer = Documents.Settings.Printing.IDBaseReport(Doklady.Vydane.Enums.VychoziTiskopisy.FakturaVydana)
+        Dim Tiskopis = Function(Sloupec As String) If(Val(L(Sloupec) & "") > 0, CInt(Val(L(Sloupec) & "")), Faktura)
         If Val(L("LIC_AutoPrint") & "") = 1 Then
             For Each Tisk In {"1", "2"}
-                Dim IDReport As Integer = CInt(Val(L("LIC_AutoPrintIDReport" & Tisk) & ""))
-                If IDReport < 1 Then IDReport = Faktura
+                Dim IDReport As Integer = Tiskopis("LIC_AutoPrintIDReport" & Tisk)
                 If IDReport > 0 Then Global.Core.Printing.Print.PrintOnVirtualPrinter(IDReport, CStr(IDDoklad), "", "", "", "", Math.Max(1, CInt(Val(L("LIC_AutoPrintCopies" & Tisk) & ""))),
                                                                                       Global.Core.Printing.Enums.QryType.VydanaFaktura, Trim(L("LIC_AutoPrintStation") & ""))
             Next
         End If
-        Dim Mail As Integer = CInt(Val(L("LIC_AutoSendEmailIDReport") & ""))
-        If Mail < 1 Then Mail = Faktura
+        Dim Mail As Integer = Tiskopis("LIC_AutoSendEmailIDReport")
         If Val(L("LIC_AutoSendEmail") & "") = 1 AndAlso Trim(L("LIC_AutoSendEmailAddr") & "") <> "" AndAlso Mail > 0 Then
             ' Priloha jako u tisku faktury (052 Tisk_Faktura): PDF tiskopisu, po odeslani smazane.
             Dim PDF As String = Global.Core.Printing.Print.CreatePDF(Mail, IDDoklad, , , , , Global.Core.Printing.Enums.QryType.qryPDF, "Faktura_" & Doklady.Vydane.Doklad.CisloDokladu(IDDoklad))

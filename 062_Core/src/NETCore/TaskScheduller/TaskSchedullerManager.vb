@@ -18,7 +18,7 @@ Public Class TaskSchedullerManager
         End Try
         If Typ = TypSupplierPriceStatistics Then
             Call New TI_SupplierPriceStatistics().RunTask()
-        ElseIf Typ = TI_EDIAutomatedImport.Typ Then
+        ElseIf Typ = enums_TypyUkolu.tt_EDI Then
             Call New TI_EDIAutomatedImport().RunTask(ID)
         ElseIf Typ = enums_TypyUkolu.tt_Licence Then
             Call New TI_Licence().RunTask(ID)
