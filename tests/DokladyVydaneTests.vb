@@ -470,6 +470,37 @@ Public Class DokladyVydaneTests
     End Sub
 
     ''' <summary>
+    ''' The same rate button twice: the invoice of 2 x 150 at 21 % to EUR at 25/25, then back to CZK at
+    ''' 1/1, is domestic again (Je_Zahranicni 0, all four rates 1) with 363 CZK = 363 CZK, items 150 = 150.
+    ''' </summary>
+    <Fact>
+    Public Sub ZmenaKurzu_BackToCZKIsDomestic()
+        Dim ID = Faktura("T052E-18", ProduktSDPH())
+        MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
+        Application.DoEvents()
+        Dim Mena = Function(IDMena As Integer, Kurz As Double) New Action(Of Form)(
+            Sub(Dlg)
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cboMenaNova").Value = IDMena
+                Find(Of Ixleza.Controls.INumericEditor)(Dlg, "nm_Kurz2").Value = Kurz
+                Find(Of Ixleza.Controls.INumericEditor)(Dlg, "nm_Kurz_Ucetni2").Value = Kurz
+                Klik(Find(Of Control)(Dlg, "BtnOK"))
+            End Sub)
+        Using F = Application.OpenForms.OfType(Of IxleZa.Vydej.Seznam_Doklady).Last
+            Otevrit(F, Najit(F, "T052E-18"),
+                    Sub(Editor)
+                        Dim Tlacitko = Find(Of Control)(Find(Of IxleZa.Vydej.Rozpis_DPH)(Editor, "Rozpis_DPH1"), "UltraButton1")
+                        Klik(Tlacitko)
+                        Klik(Tlacitko)
+                        Klik(Find(Of Control)(Editor, "BtnStorno"))
+                    End Sub, Mena(2, 25), Mena(1, 1))
+        End Using
+        Assert.Empty(Shown)
+        Dim Cisla = Function(Zdroj As String, Sloupce As String()) Sloupce.Select(Function(c) Math.Round(CDbl(Value("SELECT " & c & " FROM " & Zdroj & "=@ID", ID)), 2))
+        Assert.Equal({1.0, 0.0, 1.0, 1.0, 1.0, 1.0, 363.0, 363.0}, Cisla("DOKLADY WHERE ID", {"ID_Mena_Cizi", "Je_Zahranicni", "Kurz", "Kurz_Ucto", "Kurz2", "Kurz_Ucto2", "Castka", "Castka_Cizi"}))
+        Assert.Equal({150.0, 150.0}, Cisla("DOKLADY_Polozky WHERE ID_Doklad", {"Cena_MJ", "Cena_MJ_Cizi"}))
+    End Sub
+
+    ''' <summary>
     ''' The credit note's items tool AddEditor (frmVydejka_Editor, in the credit note opened from the
     ''' list) lists the customer's sold item of 2 ks at 150 (21 %); Přidat (mínusem, with the percentage)
     ''' copies it with its quantity and unit, the price changed by the percentage, and closing the tool

@@ -33,6 +33,7 @@ Public Class frmZmenaKurzu
             rst = cmd.ExecuteReader()
             ' With no matching row, the labels keep their designer text and the combo stays empty.
             If rst.Read Then
+                iIDMena = CInt(Val(rst("ID_Mena") & ""))
                 ' Rounded to 4 decimals to match the "#0.0000" format and nnn.nnnn mask of the
                 ' editors.
                 iKurz = Math.Round(Database.cSysnum(rst("Kurz2") & ""), 4)

@@ -32,6 +32,7 @@ Public Class frmZmenaKurzuVydejka
             rs = cmd.ExecuteReader
 
             If rs.Read = True Then
+                iIDMena = CInt(Val(rs("ID_Mena") & ""))
                 ' Rounded to 4 decimals to match the editor's "#0.0000" format and "nnn.nnnn"
                 ' mask.
                 iKurz = Math.Round(Database.cSysnum(rs("Kurz") & ""), 4)
