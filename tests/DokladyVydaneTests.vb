@@ -441,12 +441,15 @@ Public Class DokladyVydaneTests
 
     ''' <summary>
     ''' The amounts panel's rate button (052 frmZmenaKurzu) in the invoice editor opened from the list:
-    ''' EUR at 25, accounting rate 25, keeping the main-currency amounts (the default), turns the invoice
-    ''' of 2 x 150 at 21 % into one in EUR at 25 with no error box: the item 6 EUR a unit, its 150 CZK
-    ''' kept, the invoice 363 CZK and 14,52 EUR.
+    ''' EUR at 25, accounting rate 25, turns the invoice of 2 x 150 at 21 % into one in EUR at 25 with no
+    ''' error box, keeping the main-currency amounts (the default: the item 150 CZK = 6 EUR, the invoice
+    ''' 363 CZK = 14,52 EUR) or the foreign ones (optPonechatCizi: 150 EUR = 3 750 CZK, 363 EUR = 9 075 CZK);
+    ''' the item then opened in its editor (Add_Polozka_Zbozi) and OK'd unchanged keeps them.
     ''' </summary>
-    <Fact>
-    Public Sub ZmenaKurzu_EURKeepsTheMainCurrencyAmounts()
+    <Theory>
+    <InlineData("optPonechatZakladni", 363.0, 14.52, 150.0, 6.0)>
+    <InlineData("optPonechatCizi", 9075.0, 363.0, 3750.0, 150.0)>
+    Public Sub ZmenaKurzu_EURKeepsTheChosenAmounts(Volba As String, Castka As Double, CastkaCizi As Double, Cena As Double, CenaCizi As Double)
         Dim ID = Faktura("T052E-17", ProduktSDPH())
         MainWindow.RunModule("VYDANE_DOKL_SEZNAM")
         Application.DoEvents()
@@ -454,19 +457,24 @@ Public Class DokladyVydaneTests
             Otevrit(F, Najit(F, "T052E-17"),
                     Sub(Editor)
                         Klik(Find(Of Control)(Find(Of IxleZa.Vydej.Rozpis_DPH)(Editor, "Rozpis_DPH1"), "UltraButton1"))
+                        Dim Polozky = Find(Of IxleZa.Vydej.ctlPolozkyDokladu)(Editor, "Synaptic_Vydej_Polozky1")
+                        Find(Of Core.IxleZaGrid)(Polozky, "Grd").Rows(0).Selected = True
+                        VydejkaEditorTests.ClickTool(Polozky, "Edit")
                         Klik(Find(Of Control)(Editor, "BtnStorno"))
                     End Sub,
                     Sub(Dlg)
                         Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cboMenaNova").Value = 2
                         Find(Of Ixleza.Controls.INumericEditor)(Dlg, "nm_Kurz2").Value = 25
                         Find(Of Ixleza.Controls.INumericEditor)(Dlg, "nm_Kurz_Ucetni2").Value = 25
+                        Find(Of Ixleza.Controls.IStandardOption)(Dlg, Volba).Checked = True
                         Klik(Find(Of Control)(Dlg, "BtnOK"))
-                    End Sub)
+                    End Sub,
+                    Sub(Polozka) Klik(Find(Of Control)(Polozka, "BtnOK")))
         End Using
         Assert.Empty(Shown)
         Dim Cisla = Function(Zdroj As String, Sloupce As String()) Sloupce.Select(Function(c) Math.Round(CDbl(Value("SELECT " & c & " FROM " & Zdroj & "=@ID", ID)), 2))
-        Assert.Equal({2.0, 25.0, 25.0, 363.0, 14.52}, Cisla("DOKLADY WHERE ID", {"ID_Mena_Cizi", "Kurz2", "Kurz_Ucto2", "Castka", "Castka_Cizi"}))
-        Assert.Equal({150.0, 6.0}, Cisla("DOKLADY_Polozky WHERE ID_Doklad", {"Cena_MJ", "Cena_MJ_Cizi"}))
+        Assert.Equal({2.0, 25.0, 25.0, Castka, CastkaCizi}, Cisla("DOKLADY WHERE ID", {"ID_Mena_Cizi", "Kurz2", "Kurz_Ucto2", "Castka", "Castka_Cizi"}))
+        Assert.Equal({Cena, CenaCizi}, Cisla("DOKLADY_Polozky WHERE ID_Doklad", {"Cena_MJ", "Cena_MJ_Cizi"}))
     End Sub
 
     ''' <summary>

@@ -4,23 +4,18 @@ Namespace NETCore.Doklady.Vydane
 Partial Public Class Polozka
 
     ''' <summary>
-    ''' Prepocet polozek dokladu IDDoklad na novy kurz KurzNovy: Rezim 1 ponecha castky v cizi mene,
-    ''' Rezim 2 ponecha castky v zakladni mene (ceny v mene dokladu se prepoctou puvodnim kurzem
-    ''' dokladu ku novemu). Vraci True, kdyz prepocet probehl.
+    ''' Prepocet polozek dokladu IDDoklad na novy kurz KurzNovy jako 038 Sklad.Vydejka.PrepocetPolozekKurzem:
+    ''' Rezim 1 ponecha ceny v mene dokladu (_Cizi) a ceny v zakladni mene z nich spocte novym kurzem
+    ''' (nasobi se, s RateDivide deli), Rezim 2 ponecha ceny v zakladni mene a ceny v mene dokladu z nich
+    ''' spocte novym kurzem (PrepocetCastekPolozky). Novy kurz se zapise do Kurz kazde polozky, castky
+    ''' polozek a doklad se prepoctou. Vraci True, kdyz prepocet probehl.
     ''' </summary>
     Public Shared Function PrepocetPolozekKurzem(ByVal IDDoklad As Integer, ByVal Rezim As Integer, ByVal KurzNovy As Double) As Boolean
         If KurzNovy <= 0 Then Return False
-        If Rezim <> 2 Then Return True
-        Dim cm As New SqlCommand("UPDATE DOKLADY_Polozky SET Cena_MJ_Cizi=Cena_MJ_Cizi * K.Pomer, Cena_MJ_PoSleve_Cizi=Cena_MJ_PoSleve_Cizi * K.Pomer " &
-                                 "FROM (SELECT CASE WHEN isnull(Kurz2,0)>0 THEN Kurz2 ELSE 1 END / @Kurz AS Pomer FROM DOKLADY WHERE ID=@ID) K WHERE ID_Doklad=@ID", Database.Connection)
-        Try
-            cm.Parameters.AddWithValue("@Kurz", KurzNovy)
-            cm.Parameters.AddWithValue("@ID", IDDoklad)
-            cm.ExecuteNonQuery()
-        Finally
-            Database.Close(cm)
-        End Try
-        PrepocetCastekPolozky(IDDoklad, False, "ID_Doklad")
+        Dim Kurz As String = If(Core.Setting.SettingForMenaKurz.RateDivide, " / ", " * ") & "@P1"
+        If Rezim = 1 Then Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ=isnull(Cena_MJ_Cizi,0)" & Kurz & ", Cena_MJ_PoSleve=isnull(Cena_MJ_PoSleve_Cizi,0)" & Kurz & " WHERE ID_Doklad=@P0", IDDoklad, KurzNovy)
+        Prikaz("UPDATE DOKLADY_Polozky SET Kurz=@P1 WHERE ID_Doklad=@P0", IDDoklad, KurzNovy)
+        PrepocetCastekPolozky(IDDoklad, Rezim = 2, "ID_Doklad")
         Doklad.PrepocetDokladu(IDDoklad)
         Return True
     End Function
