@@ -239,10 +239,12 @@ Public Class EDIDodavateleTests
 
     ''' <summary>
     ''' ACI invoices: an invoice of the service becomes a received invoice, a document of a negative
-    ''' total a received credit note.
+    ''' total a received credit note; the supplier a Czech VAT payer, the invoice is domestic, with VAT.
     ''' </summary>
     <Fact>
     Public Sub Aci_InvoicesAndCreditNotesOfTheServiceAreImported()
+        Value("UPDATE SYSTEM_Kontakty SET Stat=5, PlatceDPH=1, DIC=N'CZ12345678' WHERE ID=@ID", Supplier)
+        Value("UPDATE SKLAD_Produkty SET ID_SazbaDPH=(SELECT ID FROM GLOBAL_DPH_Sazby WHERE IDKey=1) WHERE ID=@ID", Product)
         Dim Port = AciPort
         AciWS.Server.Start(Port, Store)
         Environment.SetEnvironmentVariable("IXLEZA_ACIWS_URL", "http://127.0.0.1:" & Port & "/I6WebService/")
@@ -264,6 +266,8 @@ Public Class EDIDodavateleTests
         Assert.Equal({Tuple.Create(Product, -1.0)}, Items("EDIONLINE-ACIDB"))
         Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIFA'", Supplier)))
         Assert.Equal(8, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIDB'", Supplier)))
+        Dim Doklad = Core.NETCore.Database.Tabulka("SELECT Je_Zahranicni, Je_Zahranicni_BezDPH, Castka_Zaklad, Castka_DPH FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-ACIFA'", "@ID", Supplier).Rows(0).ItemArray
+        Assert.Equal({0, 0, 360, 75.6}, Doklad.Select(Function(x) Math.Round(CDbl(x), 2)))
     End Sub
 
 #Region "The received documents' lists"

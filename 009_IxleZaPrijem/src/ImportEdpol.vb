@@ -58,8 +58,8 @@ Public Class ImportEdpol
                         Core.NETCore.Ciselniky.Ciselnik.FillList(19, CboMena1, 2, iIDCurrency, True, " ", Core.CoreOld.enums_CntrSortType.None, Core.CoreOld.enums_CntrSortOrder.Ascending)
                         Loaded = True
 
-                        ' For a partner outside the EU, the user may toggle "without VAT", and it
-                        ' defaults to checked for VAT payers. Inside the EU it is always unchecked
+                        ' For a foreign partner, the user may toggle "without VAT", and it
+                        ' defaults to checked for VAT payers. At home it is always unchecked
                         ' and locked.
                         If Core.NETCore.Partneri.Partner.PlatceDPH(iIDPartner) Then
                             ChkBezDPH.Checked = True
@@ -495,7 +495,7 @@ Public Class ImportEdpol
                         ' default currency.
                         If IDMena = -1 Then IDMena = DefaultCurrencyID
 
-                        ' VAT is recalculated only for partners whose country lies outside the EU.
+                        ' The document is foreign only for partners whose country is not our own.
                         Dim PrepocetDPH As Boolean = IIf(Core.NETCore.WorldRegions.Region.Region(Core.NETCore.Partneri.Partner.Country(iIDPartner).IDCountry).IDRegion <> Core.NETCore.WorldRegions.Region.Regions.EU, True, False)
 
 

@@ -144,8 +144,8 @@ Public Class ImportDokladyACI
                 Dim IdCurrency As Integer = Core.NETCore.Partneri.Partner.IDCurrency(iIDPartner)
 
                 ' Both branches fill the currency list the same way. They differ only in the VAT
-                ' checkbox. Non-EU partners get it enabled and checked when the partner is a VAT
-                ' payer. EU partners get it disabled and unchecked.
+                ' checkbox. Foreign partners get it enabled and checked when the partner is a VAT
+                ' payer. Domestic partners get it disabled and unchecked.
                 If Partner.Region(iIDPartner).IDRegion <> WorldRegions.Region.Regions.EU Then
                     Loaded = False
 

@@ -79,7 +79,7 @@ Public Class ImportDokladyMP
                     Ciselniky.Ciselnik.FillList(19, CboMena1, 2, iIDMena, True, " ", -1, Core.CoreOld.enums_CntrSortOrder.AToZ)
                     Me.Loaded = True
 
-                    ' Only outside the SR region can the user change the "without VAT" flag; VAT
+                    ' Only outside our own country can the user change the "without VAT" flag; VAT
                     ' payers start with it checked.
                     If Partner.PlatceDPH(iIDPartner) Then
                         Me.ChkBezDPH.Checked = True
@@ -483,7 +483,7 @@ Public Class ImportDokladyMP
                         Dim iIDMena As Integer = Core.NETCore.WorldRegions.Currency.Currency.ID
                         ' A currency value of -1 keeps the default currency.
                         If CInt(Me.CboMena1.SelectedItem.DataValue) <> -1 Then iIDMena = CInt(Me.CboMena1.SelectedItem.DataValue)
-                        ' Any region other than SR is created as a foreign-currency document.
+                        ' Any region other than our own is created as a foreign-currency document.
                         Dim JeMena As Boolean = CBool(IIf(WorldRegions.Region.Region(Partner.Country(iIDPartner).IDCountry).IDRegion = WorldRegions.Region.Regions.SR, False, True))
 
 

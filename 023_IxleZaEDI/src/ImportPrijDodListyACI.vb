@@ -117,8 +117,8 @@ Public Class ImportPrijDodListyACI
 
                 Dim iMena As Integer = Partner.IDCurrency(Me.iIDPartner)
 
-                ' Outside Europe the VAT checkbox can be changed, and it starts checked when the
-                ' partner is a VAT payer. In Europe it is always unchecked and locked.
+                ' Outside our own country the VAT checkbox can be changed, and it starts checked when the
+                ' partner is a VAT payer. At home it is always unchecked and locked.
                 If Partner.Region(Me.iIDPartner).IDRegion <> Core.NETCore.WorldRegions.Region.Regions.Evropa Then
                     ' Loaded is cleared while FillList fills the combo, so CboMena1_ValueChanged
                     ' does not fetch rates halfway through. GetKurzy is called explicitly once the
@@ -389,8 +389,8 @@ Public Class ImportPrijDodListyACI
                         i2 = CInt(CboMena1.SelectedItem.DataValue)
                         ' A currency value of -1 falls back to i1.
                         If i2 = -1 Then i2 = i1
-                        ' The document is flagged external when the partner's country lies outside
-                        ' the Europe region.
+                        ' The document is flagged external when the partner's country is not our
+                        ' own.
                         iExternal = IIf(Core.NETCore.WorldRegions.Region.Region(Partner.Country(Me.iIDPartner).IDCountry).IDRegion <> Core.NETCore.WorldRegions.Region.Regions.Evropa, True, False)
 
                         i = Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, _

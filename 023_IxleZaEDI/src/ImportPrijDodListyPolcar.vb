@@ -156,8 +156,8 @@ Public Class ImportPrijDodListyPolcar
 
             If iIDPartner > 0 Then
                 Dim eIDCurrency As Integer = Partneri.Partner.IDCurrency(iIDPartner)
-                ' For non-RoW partners, the VAT checkbox stays editable and follows PlatceDPH. For
-                ' RoW partners it is forced off and locked.
+                ' For foreign partners, the VAT checkbox stays editable and follows PlatceDPH. For
+                ' domestic partners it is forced off and locked.
                 If Partneri.Partner.Region(iIDPartner).IDRegion <> WorldRegions.Region.Regions.RoW Then
 
                     Loaded = False
@@ -469,8 +469,8 @@ Public Class ImportPrijDodListyPolcar
                         ' A currency value of -1 falls back to the home currency.
                         If iCurr = -1 Then iCurr = iIDCurrency
                         Dim vatDPH As Boolean
-                        ' VAT handling is off only when the partner's country lies in the RoW
-                        ' region.
+                        ' vatDPH, Create's foreign flag, is off only when the partner's country is our
+                        ' own.
                         If WorldRegions.Region.Region(Partneri.Partner.Country(iIDPartner).IDCountry).IDRegion = WorldRegions.Region.Regions.RoW Then vatDPH = False Else vatDPH = True
 
                         ' The document date comes from the note. The other dates and the

@@ -4,7 +4,7 @@ Namespace NETCore.WorldRegions
 ''' </summary>
 Public Class Region
 
-    ''' <summary>Oblasti; ceska jmena i zkratky, jak je casti pisou (hodnoty jako RALMETECCurrency.Regions).</summary>
+    ''' <summary>Oblasti; ceska jmena i zkratky, jak je casti pisou (hodnoty jako RALMETECCurrency.Regions: 1 tuzemsko, 3 ostatni).</summary>
     Public Enum Regions
         _NA = -1
         CZ = 1
@@ -12,14 +12,14 @@ Public Class Region
         ČESKÁREPUBLIKA = 1
         CZSK = 2
         SK = 3
-        ' As 023's supplier imports name them: home (CZK) and the rest of the world (RALMETECCurrency.Regions.Other).
+        ' Jak dovozy dodavatelu (023, 009) jmenuji tuzemsko: oblast, kterou Region vraci pro stat firmy.
         CZK = 1
-        RoW = 3
+        RoW = 1
         CR = 1
         Czech = 1
-        EU = 2
-        Evropa = 2
-        SR = SK
+        EU = 1
+        Evropa = 1
+        SR = 1
         ' Jak je jmenuji okna prijatych dokladu (009).
         Domestic = CZ
         ALR = CZ
