@@ -45,6 +45,7 @@ Public Class EDIDodavateleTests
         Value("DELETE FROM DOKLADY WHERE ID_Kontakt=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID", Supplier)
+        Value("DELETE FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Supplier)
         Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID", Product)
         Directory.Delete(Store, True)
@@ -324,7 +325,7 @@ Public Class EDIDodavateleTests
         Environment.SetEnvironmentVariable("IXLEZA_GALLENEX_URL", "http://127.0.0.1:" & GallenexPort & "/")
         File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak6;heslo6;EDIONLINE zákazník")
         File.WriteAllText(Path.Combine(Store, "sklad.txt"), "3;SUP-100;10" & vbLf & "5;SUP-100;99")
-        Value("UPDATE SYSTEM_Kontakty SET EDISupplierWSType=5 WHERE ID=@ID", Supplier)
+        Core.NETCore.Partneri.Dodavatel.Dodavatel.EDISupplierWSType(Supplier) = 5
         Configuration("<Configuration GallenexLogin=""zak6"" GallenexPassword=""heslo6""><Stock StockID=""3"" Poradi=""1"" Rozvoz=""2"" Cas=""23:59""/></Configuration>")(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko)
         Dim Order = CInt(Value("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, ID_Kontakt, Cislo_Objednavky) VALUES (2, getdate(), @ID, N'EDIONLINE-OBJ'); SELECT SCOPE_IDENTITY()", Supplier))
         For Each c In Codes
@@ -391,7 +392,8 @@ Public Class EDIDodavateleTests
         PolcarWS.Server.Start(PolcarPort, Store)
         Environment.SetEnvironmentVariable("IXLEZA_POLCAR_URL", "http://127.0.0.1:" & PolcarPort & "/")
         File.WriteAllText(Path.Combine(Store, "ucty.txt"), "zak7;heslo7;D1;C78")
-        Value("UPDATE SYSTEM_Kontakty SET EDISupplierWSType=4, EDIAvailability=1 WHERE ID=@ID", Supplier)
+        Value("UPDATE SYSTEM_Kontakty SET EDIAvailability=1 WHERE ID=@ID", Supplier)
+        Core.NETCore.Partneri.Dodavatel.Dodavatel.EDISupplierWSType(Supplier) = 4
         Dim Centre = Core.NETCore.Strediska.UI.BranchList.First
         Value("DELETE FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID", Supplier)
         Configuration("<Configuration PolcarLogin=""zak7"" PolcarPassword=""heslo7"" PolcarWZDistributorCode=""D1"" PolcarWZCustomerNumber=""C78"" PolcarWZLanguageID=""1"" PolcarWZShippingAddressCode=""A1""/>")(Centre)

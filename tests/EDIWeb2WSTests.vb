@@ -60,6 +60,7 @@ Public Class EDIWeb2WSTests
         Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID", Supplier)
         Value("DELETE FROM GLOBAL_Tasks WHERE EDI_IDPartner=@ID", Supplier)
+        Value("DELETE FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Supplier)
         Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID", Product)
         Directory.Delete(Store, True)
@@ -93,6 +94,16 @@ Public Class EDIWeb2WSTests
         ContextSaved = True
         WindowsFormsSynchronizationContext.AutoInstall = False
         Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+    End Sub
+
+    ''' <summary>The service's delivery note of today for the login zak1: 3 pcs of MP-100 at 40 (120 without VAT).</summary>
+    Private Sub DeliveryNote(Number As String)
+        Dim Note As New InterfaceDefinition.RALMETECInformation.DeliveryNote With {.DeliveryNoteID = 1, .Number = Number, .DateCreated = Date.Today, .CurrencyOfPayment = "CZK"}
+        Note.Items.Add("MP-100", New InterfaceDefinition.RALMETECInformation.DeliveryNoteItem(1, 1, -1, -1, "MP-100", "MP-100", "", 3, 0, 40, 48, 120, 145, 120, "ks", "Filtr", "", 21, "", ""))
+        Directory.CreateDirectory(Path.Combine(Store, "dodaci", "zak1"))
+        Using s = File.Create(Path.Combine(Store, "dodaci", "zak1", "1.xml"))
+            Call New Runtime.Serialization.DataContractSerializer(Note.GetType).WriteObject(s, Note)
+        End Using
     End Sub
 
     ''' <summary>
@@ -159,7 +170,7 @@ Public Class EDIWeb2WSTests
     Public Sub SendForm_SendsTheSupplierOrderThroughWeb2WS()
         File.WriteAllText(Path.Combine(Store, "sklad.txt"), "MP-100;;10;50;Filtr")
         File.WriteAllText(Path.Combine(Store, "typy.txt"), "BezneObjednani")
-        Value("UPDATE SYSTEM_Kontakty SET EDISupplierWSType=1 WHERE ID=@ID", Supplier)
+        Core.NETCore.Partneri.Dodavatel.Dodavatel.EDISupplierWSType(Supplier) = 1
         Dim Order = CInt(Value("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, ID_Kontakt, Cislo_Objednavky) VALUES (2, getdate(), @ID, N'WEB2WS-OBJ'); SELECT SCOPE_IDENTITY()", Supplier))
         Value("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, Cizi_Kod, Mnozstvi) VALUES (@ID, " & Product & ", N'MP-100', 4)", Order)
         Core.NETCore.EDI.EDIOnline.SetNew(IxleZa.EDI.PCL.GetInterface)
@@ -190,14 +201,10 @@ Public Class EDIWeb2WSTests
     <Fact>
     Public Sub AutomatedTask_RunFromThePartnersEDIWindowReceivesTheServicesDeliveryNoteOnStock()
         Dim Centre = Core.NETCore.Strediska.UI.BranchList.First
-        Value("UPDATE SYSTEM_Kontakty SET EDISupplierWSType=1, EDIAvailability=1, EDIUseStrediskoLogin=1 WHERE ID=@ID", Supplier)
+        Value("UPDATE SYSTEM_Kontakty SET EDIAvailability=1, EDIUseStrediskoLogin=1 WHERE ID=@ID", Supplier)
+        Core.NETCore.Partneri.Dodavatel.Dodavatel.EDISupplierWSType(Supplier) = 1
         Value("INSERT INTO SYSTEM_Kontakty_EDISettings (IDPartner, IDStredisko, Login, Pass) VALUES (@ID, " & Centre & ", N'zak1', N'heslo1')", Supplier)
-        Dim Note As New InterfaceDefinition.RALMETECInformation.DeliveryNote With {.DeliveryNoteID = 1, .Number = "W2W-AUTO", .DateCreated = Date.Today, .CurrencyOfPayment = "CZK"}
-        Note.Items.Add("MP-100", New InterfaceDefinition.RALMETECInformation.DeliveryNoteItem(1, 1, -1, -1, "MP-100", "MP-100", "", 3, 0, 40, 48, 120, 145, 120, "ks", "Filtr", "", 21, "", ""))
-        Directory.CreateDirectory(Path.Combine(Store, "dodaci", "zak1"))
-        Using s = File.Create(Path.Combine(Store, "dodaci", "zak1", "1.xml"))
-            Call New Runtime.Serialization.DataContractSerializer(Note.GetType).WriteObject(s, Note)
-        End Using
+        DeliveryNote("W2W-AUTO")
         Value("INSERT INTO GLOBAL_Tasks (Popis, IDTaskType, EDI_IDPartner, EDI_IDStredisko, EDI_GetDeliveryNotes, EDI_GetInvoices, EDI_AutoCommit, EDI_DaysBack, EDI_ErrBehavior) " &
               "VALUES (N'W2W', 5, @ID, " & Centre & ", 1, 0, 1, 1, 2)", Supplier)
         Core.NETCore.EDI.EDIOnline.SetNew(IxleZa.EDI.PCL.GetInterface)
@@ -214,6 +221,45 @@ Public Class EDIWeb2WSTests
         Assert.Empty(Messages)
         Assert.Equal({Tuple.Create(Product, 3.0)}, Items("W2W-AUTO"))
         Assert.Equal(1, CInt(Value("SELECT isnull(Uzamceno,0) FROM DOKLADY WHERE ID_Kontakt=@ID", Supplier)))
+    End Sub
+
+    ''' <summary>
+    ''' A Czech supplier, VAT payer, set to Ixleza Web2 on its card's EDI window (frmEDIConfig: EDI on,
+    ''' the type, the service's URL; saved) is offered by the EDI receipt (ImportEDI); "Načíst data"
+    ''' lists the service's delivery note and "Spustit import" writes it, domestic, with VAT.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportEDI_SupplierSetToWeb2OnItsCardHasItsDeliveryNoteFetchedAndImported()
+        Value("UPDATE SYSTEM_Kontakty SET Stat=5, PlatceDPH=1, WEB2_URL=NULL WHERE ID=@ID", Supplier)
+        Value("UPDATE SKLAD_Produkty SET ID_SazbaDPH=(SELECT ID FROM GLOBAL_DPH_Sazby WHERE IDKey=1) WHERE ID=@ID", Product)
+        DeliveryNote("W2W-EDI")
+        ' The service is called on the window's thread (see above).
+        WithoutWindowsContext()
+        Dim Messages As New List(Of String)
+        Using Tick = CloseBoxes(Messages)
+            Using C As New Ixleza.Partneri.frmEDIConfig(Supplier)
+                C.Show()
+                Find(Of Ixleza.Controls.IStandardCheckBox)(C, "chkUseEDI").Checked = True
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(C, "cboEdiWSType").Value = Core.NETCore.EDI.EDIOnline.EdiWSTypes.Ixleza_Web2_ws
+                Find(Of Control)(C, "txtWEB2Url").Text = "http://127.0.0.1:" & Port
+                InventuraTests.Klik(Find(Of Control)(C, "btnAccept"))
+            End Using
+            Using F As New IxleZa.EDI.ImportEDI(IxleZa.EDI.ImportEDI.ImportType.DeliveryNote)
+                F.Show()
+                Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(F, "tbDefault").Tabs("Online").Selected = True
+                Dim Dodavatele = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboDodavatel")
+                Dim Nazvy = Dodavatele.Items.Cast(Of Infragistics.Win.ValueListItem).Select(Function(i) i.DisplayText).ToList
+                Assert.Contains("WEB2WS dodavatel", Nazvy)
+                Dodavatele.SelectedIndex = Nazvy.IndexOf("WEB2WS dodavatel")
+                Find(Of Ixleza.Controls.IStandardButton)(F, "btnGetEdiOnline").PerformClick()
+                Assert.Equal(1, Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(F, "grd").Rows.Count)
+                Find(Of Ixleza.Controls.IStandardButton)(F, "btn_ImportStart").PerformClick()
+            End Using
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal({Tuple.Create(Product, 3.0)}, Items("W2W-EDI"))
+        Dim Doklad = Core.NETCore.Database.Tabulka("SELECT Castka_Zaklad, Castka_DPH, Je_Zahranicni FROM DOKLADY WHERE ID_Kontakt=@ID", "@ID", Supplier).Rows.Cast(Of DataRow).Single.ItemArray
+        Assert.Equal({120, 25.2, 0}, Doklad.Select(Function(x) Math.Round(CDbl(x), 2)))
     End Sub
 #End Region
 

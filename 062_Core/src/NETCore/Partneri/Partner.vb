@@ -277,10 +277,10 @@ Public Class Partner
 
     ''' <summary>
     ''' Nastaveni partnera (profilu objednavek pod zapornym ID) ve sloupci Sloupec jeho radku
-    ''' SYSTEM_Kontakty_Settings bez strediska, odkud je cte 038 CustomOrderConfiguration a 046
-    ''' (seznam partneru, prehled bonusu); Nothing, kdyz radek nebo hodnota chybi.
+    ''' SYSTEM_Kontakty_Settings bez strediska, odkud je cte 038 CustomOrderConfiguration, 046
+    ''' (seznam partneru, prehled bonusu) a 023 (ImportEDI: EDIWSType); Nothing, kdyz radek nebo hodnota chybi.
     ''' </summary>
-    Private Shared Function HodnotaNastaveni(ByVal ID As Integer, ByVal Sloupec As String) As Object
+    Friend Shared Function HodnotaNastaveni(ByVal ID As Integer, ByVal Sloupec As String) As Object
         Return Database.Hodnota("SELECT " & Sloupec & " FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@ID AND isnull(IDStredisko,-1)=-1", "@ID", ID)
     End Function
 
@@ -289,7 +289,7 @@ Public Class Partner
     End Function
 
     ''' <summary>Zapise nastaveni do radku partnera; kdyz jeste neni, zalozi jej (stredisko -1).</summary>
-    Private Shared Sub ZapsatNastaveni(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
+    Friend Shared Sub ZapsatNastaveni(ByVal ID As Integer, ByVal Sloupec As String, ByVal Value As Object)
         If Database.Execute("UPDATE SYSTEM_Kontakty_Settings SET " & Sloupec & "=@Value WHERE IDPartner=@ID AND isnull(IDStredisko,-1)=-1", "@Value", Value, "@ID", ID) = 0 Then
             Database.Execute("INSERT INTO SYSTEM_Kontakty_Settings (IDPartner, IDStredisko, " & Sloupec & ") VALUES (@ID, -1, @Value)", "@ID", ID, "@Value", Value)
         End If

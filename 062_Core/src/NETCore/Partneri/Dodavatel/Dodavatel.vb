@@ -110,10 +110,10 @@ Public Class Dodavatel
 
     Public Shared Property EDISupplierWSType(ByVal ID As Integer) As Integer
         Get
-            Return Partner.Cislo(ID, "EDISupplierWSType")
+            Return CInt(If(Partner.HodnotaNastaveni(ID, "EDIWSType"), -1))
         End Get
         Set(ByVal Value As Integer)
-            Partner.Nastavit(ID, "EDISupplierWSType", Value)
+            Partner.ZapsatNastaveni(ID, "EDIWSType", Value)
         End Set
     End Property
 
