@@ -50,8 +50,6 @@ ALTER TABLE SYSTEM_Kontakty ADD
     EDIDontUseMinicross int NULL,
     EDIPercentCharge float NULL,
     EDISendCustomInfo int NULL,
-    -- -1: no service type chosen yet, for which the EDI settings (frmEDIConfig) select the first.
-    EDISupplierWSType int NOT NULL DEFAULT -1,
     EDIUseStrediskoLogin int NULL,
     EDIUseSupplierInternalCode int NULL,
     Eshop_EnableChildRegistration int NULL,
