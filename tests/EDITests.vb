@@ -246,6 +246,35 @@ Public Class EDITests
     End Sub
 
     ''' <summary>
+    ''' Pohoda's received documents: payables imported in the received list (009) from another system's file, its
+    ''' unknown IČ and bad date refused, get the next internal numbers of the received invoices' series and are written.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportToOtherIS_PohodaWritesPayablesImportedFromAnotherIS()
+        Value("UPDATE SYSTEM_Kontakty SET ICO=N'99104004' WHERE ID=@ID", Partner())
+        Dim Dalsi = CInt(Value("SELECT Posledni + 1 FROM DOKLADY_CiselneRady WHERE DruhDokladu=700071"))
+        Dim Soubor = TempFile(".csv")
+        File.WriteAllLines(Soubor, {"EDITEST-Z-1;99104004;1.12.2026;15.12.2026;1210,50", "EDITEST-Z-2;99104004;2.12.2026;16.12.2026;500",
+                                    "EDITEST-Z-3;99104999;2.12.2026;16.12.2026;100", "EDITEST-Z-4;99104004;32.12.2026;16.12.2026;100"})
+        Using F As New IxleZa.Prijem.FrmPrijateDoklady
+            F.Show()
+            Application.DoEvents()
+            Dialogy(Sub() Nastroj(Find(Of IxleZa.Prijem.Seznam_Doklady)(F, "Seznam_Doklady1"), "ImportZavazkuMimoIS"),
+                    Sub(Dlg)
+                        Find(Of Control)(Dlg, "TxtSoubor").Text = Soubor
+                        Find(Of Button)(Dlg, "BtnImport").PerformClick()
+                        Assert.Equal(3, Find(Of ListBox)(Dlg, "LstVysledek").Items.Count)
+                        Dlg.Close()
+                    End Sub)
+        End Using
+        Dim FileName = TempFile(".xml")
+        Export(IxleZa.EDI.Export.ExportType.PohodaPrijateDokladyXML, New Date(2026, 12, 1), New Date(2026, 12, 31), FileName, Function() File.ReadAllText(FileName).Contains("</dat:dataPack>"))
+        Dim Cisla = XDocument.Load(FileName).Descendants.Where(Function(x) x.Name.LocalName = "originalDocument" AndAlso x.Value.StartsWith("EDITEST-Z")).
+                    Select(Function(x) x.Value & " " & x.Parent.Descendants.Single(Function(n) n.Name.LocalName = "numberRequested").Value)
+        Assert.Equal({"EDITEST-Z-1 PFA" & Dalsi.ToString("000000"), "EDITEST-Z-2 PFA" & (Dalsi + 1).ToString("000000")}, Cisla.OrderBy(Function(c) c).ToArray)
+    End Sub
+
+    ''' <summary>
     ''' ExportToOtherIS from the main window, with no export type saved: the window opens on its default
     ''' (Helios Orange), and its buttons follow it (that system's export takes no file).
     ''' </summary>

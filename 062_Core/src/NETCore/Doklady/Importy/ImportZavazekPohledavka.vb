@@ -59,8 +59,8 @@ Public Class ImportZavazekPohledavka
             cm.Parameters.AddWithValue("@ICO", Trim(Udaje(1)))
             IDPartner = CInt(Val(cm.ExecuteScalar & ""))
             If IDPartner < 1 Then Return "partner s IČ " & Trim(Udaje(1)) & " neexistuje"
-            cm.CommandText = "INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, ID_Prijemce, ID_Stredisko, ID_Uzivatel, Cislo_Dokladu, Datum, Datum_ZdanPlneni, Datum_Splatnost, Castka, Castka_Celkem, ID_Mena, ID_Mena_Cizi, Kurz2) " &
-                             "VALUES (@Typ, @Druh, @Partner, @Partner, @Stredisko, @Uzivatel, @Cislo, @Datum, @Datum, @Splatnost, @Castka, @Castka, @Mena, @Mena, 1)"
+            cm.CommandText = "INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, ID_Prijemce, ID_Stredisko, ID_Uzivatel, Cislo_Dokladu, Datum, Datum_ZdanPlneni, Datum_Splatnost, Castka, Castka_Celkem, ID_Mena, ID_Mena_Cizi, Kurz2, Je_Zahranicni) " &
+                             "VALUES (@Typ, @Druh, @Partner, @Partner, @Stredisko, @Uzivatel, @Cislo, @Datum, @Datum, @Splatnost, @Castka, @Castka, @Mena, @Mena, 1, 0) SELECT SCOPE_IDENTITY()"
             cm.Parameters.AddWithValue("@Typ", CInt(iDruh))
             cm.Parameters.AddWithValue("@Druh", CInt(Vydane.Enums.Druhy.Faktura))
             cm.Parameters.AddWithValue("@Partner", IDPartner)
@@ -71,7 +71,8 @@ Public Class ImportZavazekPohledavka
             cm.Parameters.AddWithValue("@Splatnost", Splatnost)
             cm.Parameters.AddWithValue("@Castka", Castka)
             cm.Parameters.AddWithValue("@Mena", Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
-            cm.ExecuteNonQuery()
+            Dim NoveID As Integer = CInt(cm.ExecuteScalar)
+            If iDruh = DruhImportu.Zavazek Then Prijate.Doklad.NoveCisloInterni(CurrentConnection.mdCurrent.GetCurrentSessionInfo, NoveID)
         Finally
             Database.Close(cm)
         End Try

@@ -55,7 +55,7 @@ Public Class Doklad
     ''' faktura, dodaci list, paragon, dobropis, jinak faktura; zahranicni doklad zahranicni radu, ma-li
     ''' ji druh) na stredisku dokladu.
     ''' </summary>
-    Private Shared Sub NoveCisloInterni(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer)
+    Friend Shared Sub NoveCisloInterni(ByVal Session As CurrentConnection.CurrentSessionInfo, ByVal ID As Integer)
         Dim d As DataRow = Database.Tabulka("SELECT ID_DruhDokladu, isnull(Je_Zahranicni,0) AS Zahranicni, ID_Stredisko FROM DOKLADY WHERE ID=@ID", "@ID", ID).Rows(0)
         Dim Zahranicni As Boolean = CInt(d("Zahranicni")) = 1
         Dim Rada As Rady
