@@ -82,20 +82,12 @@ Public Class Doklad
                                       ByVal SlevaProcenta As Double, ByVal SlevaMJ As Double, ByVal SlevaCelkem As Double, Optional ByVal Poznamka As String = "", Optional ByVal Zpracovat As Boolean = True) As Integer
         Dim IDSazba As Integer = If(BezDPH, -1, If(IDSkupina > 0, Produkty.Skupina.DPHSazba(IDSkupina, -1).IDSazba, Core.Setting.SettingForSkladProdukty.KartaProduktuDPHSazba))
         Dim Sazba As Double = If(BezDPH, 0, Accounting.VAT.UI.GetDPHValue(IDSazba))
-        Dim cm As New SqlCommand("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, Mnozstvi_Prijem, Cena_MJ, Cena_MJ_PoSleve, Cena_MJ_Nakupni, Cena_Celkem, Cena_Celkem_PoSleve, Poznamka, Kurz, " &
-                                 "Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, Cena_Celkem_Cizi, Cena_Celkem_PoSleve_Cizi, DPHSazba, ID_DPH, Cena_MJ_DPH, Cena_Celkem_DPH, Cena_Celkem_DPH_Cizi) " &
-                                 "VALUES (@Doklad, @Typ, @Produkt, @Mnozstvi, @Cena * @Kurz, @Cena * @Kurz, @Cena * @Kurz, @Celkem * @Kurz, @Celkem * @Kurz, @Poznamka, @Kurz, " &
-                                 "@Cena, @Cena, @Celkem, @Celkem, @Sazba, @IDSazba, @Cena * @Kurz * @Sazba / 100, @Celkem * @Kurz * @Sazba / 100, @Celkem * @Sazba / 100) SELECT SCOPE_IDENTITY()", Database.Connection)
-        Try
-            Dim p() As Object = {"@Doklad", IDDoklad, "@Typ", CInt(Vydane.Enums.TypPolozky.Zbozi), "@Produkt", IDSkupina, "@Mnozstvi", Mnozstvi, "@Cena", CenaMJ, "@Celkem", CenaCelkem,
-                                 "@Poznamka", Poznamka & "", "@Kurz", Kurz, "@Sazba", Sazba, "@IDSazba", IDSazba}
-            For i As Integer = 0 To p.Length - 1 Step 2
-                cm.Parameters.AddWithValue(CStr(p(i)), p(i + 1))
-            Next
-            Return CInt(cm.ExecuteScalar)
-        Finally
-            Database.Close(cm)
-        End Try
+        Return CInt(Database.Scalar("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, Mnozstvi_Prijem, Cena_MJ, Cena_MJ_PoSleve, Cena_MJ_Nakupni, Cena_Celkem, Cena_Celkem_PoSleve, Poznamka, Kurz, " &
+                                    "Cena_MJ_Cizi, Cena_MJ_PoSleve_Cizi, Cena_Celkem_Cizi, Cena_Celkem_PoSleve_Cizi, DPHSazba, ID_DPH, Cena_MJ_DPH, Cena_Celkem_DPH, Cena_Celkem_DPH_Cizi) " &
+                                    "VALUES (@Doklad, @Typ, @Produkt, @Mnozstvi, @Cena * @Kurz, @Cena * @Kurz, @Cena * @Kurz, @Celkem * @Kurz, @Celkem * @Kurz, @Poznamka, @Kurz, " &
+                                    "@Cena, @Cena, @Celkem, @Celkem, @Sazba, @IDSazba, @Cena * @Kurz * @Sazba / 100, @Celkem * @Kurz * @Sazba / 100, @Celkem * @Sazba / 100) SELECT SCOPE_IDENTITY()",
+                                    "@Doklad", IDDoklad, "@Typ", CInt(Vydane.Enums.TypPolozky.Zbozi), "@Produkt", IDSkupina, "@Mnozstvi", Mnozstvi, "@Cena", CenaMJ, "@Celkem", CenaCelkem,
+                                    "@Poznamka", Poznamka & "", "@Kurz", Kurz, "@Sazba", Sazba, "@IDSazba", IDSazba))
     End Function
 
     ''' <summary>

@@ -7,8 +7,9 @@ Partial Public Class Polozka
     ''' Prepocet polozek dokladu IDDoklad na novy kurz KurzNovy jako 038 Sklad.Vydejka.PrepocetPolozekKurzem:
     ''' Rezim 1 ponecha ceny v mene dokladu (_Cizi) a ceny v zakladni mene z nich spocte novym kurzem
     ''' (nasobi se, s RateDivide deli), Rezim 2 ponecha ceny v zakladni mene a ceny v mene dokladu z nich
-    ''' spocte novym kurzem (PrepocetCastekPolozky). Novy kurz se zapise do Kurz kazde polozky, castky
-    ''' polozek a doklad se prepoctou. Vraci True, kdyz prepocet probehl.
+    ''' spocte novym kurzem (PrepocetCastekPolozky). Novy kurz se zapise do Kurz kazde polozky a castky
+    ''' polozek se prepoctou; doklad prepocte volajici (052 frmZmenaKurzu.Ulozit), az zapise novy kurz dokladu.
+    ''' Vraci True, kdyz prepocet probehl.
     ''' </summary>
     Public Shared Function PrepocetPolozekKurzem(ByVal IDDoklad As Integer, ByVal Rezim As Integer, ByVal KurzNovy As Double) As Boolean
         If KurzNovy <= 0 Then Return False
@@ -16,7 +17,6 @@ Partial Public Class Polozka
         If Rezim = 1 Then Prikaz("UPDATE DOKLADY_Polozky SET Cena_MJ=isnull(Cena_MJ_Cizi,0)" & Kurz & ", Cena_MJ_PoSleve=isnull(Cena_MJ_PoSleve_Cizi,0)" & Kurz & " WHERE ID_Doklad=@P0", IDDoklad, KurzNovy)
         Prikaz("UPDATE DOKLADY_Polozky SET Kurz=@P1 WHERE ID_Doklad=@P0", IDDoklad, KurzNovy)
         PrepocetCastekPolozky(IDDoklad, Rezim = 2, "ID_Doklad")
-        Doklad.PrepocetDokladu(IDDoklad)
         Return True
     End Function
 
