@@ -136,6 +136,10 @@ Public Class VydejkaEditorTests
             Ceny.Mnozstvi = Z.Item2
             Ceny.CenaMO = Z.Item3
             Find(Of Button)(f, "BtnOK").PerformClick()
+        ElseIf TypeOf f Is IxleZa.Vydej.frmZmenaKurzuVydejka Then
+            DirectCast(f, IxleZa.Vydej.frmZmenaKurzuVydejka).cboMenaNova.Value = 2
+            Find(Of Ixleza.Controls.INumericEditor)(f, "nm_Kurz2").Value = 25
+            Find(Of Button)(f, "BtnOK").PerformClick()
         ElseIf TypeOf f Is IxleZa.Vydej.frmCustomerConfirmation Then
             Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(f, "cboStav").Value = 2
             Find(Of Control)(f, "txtVyhrady").Text = "Chybí jeden kus"
@@ -274,6 +278,26 @@ Public Class VydejkaEditorTests
                  End Sub
         Ridit(Sub() Core.NETCore.Warehouse.Vydejka.GetNew.Open(ID))
         Assert.Equal("T052F-6  (8), T052F-7  (4)", Zpravy.First)
+    End Sub
+
+    ''' <summary>
+    ''' The editor's rate button (frmZmenaKurzuVydejka) turns a note of 2 x 150 CZK into EUR at 25,
+    ''' keeping the amounts in CZK; the editor then shows 300,00 CZK and 12,00 EUR.
+    ''' </summary>
+    <Fact>
+    Public Sub Editor_ZmenitKurzShowsTheAmountInTheNotesCurrency()
+        Dim P = Produkt("T052F-8", 10)
+        Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Dim ID = Core.NETCore.Warehouse.Vydejka.Create(Session, Partner, Partner, Core.NETCore.Warehouse.Enums.DruhVydeje.VydejkaMaterial, 1, False, -1)
+        Assert.True(Core.NETCore.Warehouse.Vydejka.CreateItem(Session, ID, P, Karty(0), 1, 2, "", 40, 150, 150, 1, 0, False, -1, True) > 0)
+        Dim Castky = ""
+        Editor = Sub(f)
+                     Find(Of Button)(f, "btnZmenitKurz").PerformClick()
+                     Castky = String.Join(" ", {"lblCastka", "lblMena", "lblCastkaCizi", "lblMaCizi"}.Select(Function(n) Find(Of Control)(f, n).Text.Trim))
+                     Find(Of Button)(f, "BtnStorno").PerformClick()
+                 End Sub
+        Ridit(Sub() Core.NETCore.Warehouse.Vydejka.GetNew.Open(ID))
+        Assert.Equal("300,00 CZK 12,00 EUR", Castky)
     End Sub
 
     ''' <summary>A delivery note of the partner with one goods item not yet written to stock.</summary>

@@ -191,9 +191,9 @@ Public Class Vydejka
         Return CInt(Val(Sloupec(ID, "ID_FormaUhrady", -1)))
     End Function
 
-    ''' <summary>Castka vydejky v jeji mene: soucet polozek po sleve (DOKLADY_Polozky.Cena_Celkem_PoSleve).</summary>
+    ''' <summary>Castka vydejky v jeji mene: soucet polozek po sleve v cizi mene.</summary>
     Public Shared Function CastkaCizi(ByVal ID As Integer) As Double
-        Return Database.cSysnum(Database.Scalar("SELECT isnull(sum(Cena_Celkem_PoSleve),0) FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", "@ID", ID) & "")
+        Return [Shared].NETCore.Sklad.Vydejka.CastkaCizi(ID)
     End Function
 
     ''' <summary>Vydejka je v cizi mene (ID_Mena_Cizi jina nez hlavni obchodni mena).</summary>
