@@ -47,7 +47,7 @@ Public Class EDIDodavateleTests
         Value("DELETE FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Supplier)
-        Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID", Product)
+        Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID OR Kod_Zbozi=N'EDIONLINE-2'", Product)
         Directory.Delete(Store, True)
         Ixleza.Controls.TSaver.ActiveLanguage = Language
     End Sub
@@ -461,22 +461,29 @@ Public Class EDIDodavateleTests
 
     ''' <summary>
     ''' ImportEDI of an invoice file in the program's own XML: both invoices of our supplier come with
-    ''' their goods line, written as a text item bearing the supplier's code.
+    ''' their goods lines (ItemTypeID 1) on the products of the minicross, each at its product's VAT:
+    ''' 180 at 21 % and 160 at 12 % make 397.
     ''' </summary>
     <Fact>
     Public Sub ImportEDI_InvoicesOfAFileAreImportedWithTheirItems()
         Value("UPDATE SYSTEM_Kontakty SET ICO=N'99887766' WHERE ID=@ID", Supplier)
+        Value("UPDATE SKLAD_Produkty SET ID_SazbaDPH=(SELECT ID FROM GLOBAL_DPH_Sazby WHERE IDKey=1) WHERE ID=@ID", Product)
+        Dim Product12 = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi, ID_SazbaDPH) SELECT 1, N'EDIONLINE-2', ID FROM GLOBAL_DPH_Sazby WHERE IDKey=2; SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SYSTEM_Kontakty_Cross (ID_Kontakt, ID_Produkt, Cizi_Kod) VALUES (@ID, " & Product12 & ", N'SUP-120')", Supplier)
         Dim Invoices As New InterfaceDefinition.RALMETECInformation.InvoiceList
         For Each n In {Tuple.Create(1L, "EDIONLINE-FA1"), Tuple.Create(2L, "EDIONLINE-FA2")}
-            Dim Invoice As New InterfaceDefinition.RALMETECInformation.Invoice(n.Item1, "", 1, n.Item2, Date.Today, Date.Today, Date.Today, "", "", "", 120, 145, 0, 145, False, "CZK", "CZK", 1, "") With {.DistributorRegNo1 = "99887766"}
-            Invoice.Items.Add("SUP-100", New InterfaceDefinition.RALMETECInformation.InvoiceItem(1, 1, -1, -1, "SUP-100", "SUP-100", "", 3, 0, 40, 48, 120, 145, 120, "ks", "Filtr", "", "", -1, 21, "", "", ""))
+            Dim Invoice As New InterfaceDefinition.RALMETECInformation.Invoice(n.Item1, "", 1, n.Item2, Date.Today, Date.Today, Date.Today, "", "", "", 340, 397, 0, 397, False, "CZK", "CZK", 1, "") With {.DistributorRegNo1 = "99887766"}
+            Invoice.Items.Add("SUP-100", New InterfaceDefinition.RALMETECInformation.InvoiceItem(1, 1, -1, -1, "SUP-100", "SUP-100", "", 2, 0, 90, 108.9, 180, 217.8, 180, "ks", "Filtr", "", "", -1, 21, "", "", ""))
+            Invoice.Items.Add("SUP-120", New InterfaceDefinition.RALMETECInformation.InvoiceItem(2, 1, -1, -1, "SUP-120", "SUP-120", "", 1, 0, 160, 179.2, 160, 179.2, 160, "ks", "Olej", "", "", -1, 12, "", "", ""))
             Invoices.Add(Invoice)
         Next
         ImportEDI(IxleZa.EDI.ImportEDI.ImportType.Invoices, Invoices.SaveToXML_Ixleza())
 
-        Assert.Equal({Tuple.Create(-1, 3.0)}, Items("EDIONLINE-FA1"))
-        Assert.Equal({Tuple.Create(-1, 3.0)}, Items("EDIONLINE-FA2"))
-        Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky p JOIN DOKLADY d ON d.ID=p.ID_Doklad WHERE d.ID_Kontakt=@ID AND p.ID_Typ=7 AND p.Cizi_Kod=N'SUP-100'", Supplier)))
+        For Each Cislo In {"EDIONLINE-FA1", "EDIONLINE-FA2"}
+            Dim Radky = Core.NETCore.Database.Tabulka("SELECT p.ID_Produkt, p.ID_Typ, p.DPHSazba FROM DOKLADY_Polozky p JOIN DOKLADY d ON d.ID=p.ID_Doklad WHERE d.ID_Kontakt=@ID AND d.Cislo_Dokladu=@Cislo ORDER BY p.ID", "@ID", Supplier, "@Cislo", Cislo)
+            Assert.Equal({Product, 1, 21, Product12, 1, 12}, Radky.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray.Select(Function(x) CInt(x))))
+            Assert.Equal(397, Math.Round(CDbl(Core.NETCore.Database.Scalar("SELECT Castka_Zaklad + Castka_DPH FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu=@Cislo", "@ID", Supplier, "@Cislo", Cislo)), 2))
+        Next
     End Sub
 
 #End Region

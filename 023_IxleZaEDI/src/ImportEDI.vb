@@ -629,10 +629,10 @@ Public Class ImportEDI
                                             CenaCelkem = (Cena * Mnozstvi)
                                         End If
 
-                                        ' The item type decides how the line is written. Polozka
-                                        ' is created directly, and 999 is skipped with no item and
-                                        ' no log line. Any other type is first matched to an
-                                        ' already stocked delivery note item.
+                                        ' The item type decides how the line is written. A text
+                                        ' line (Polozka, 7) is created directly without a product,
+                                        ' and 999 is skipped with no item and no log line. Any other
+                                        ' type is first matched to an already stocked delivery note item.
                                         Select Case CType(PolozkaDokladu.ItemTypeID, Core.NETCore.Doklady.Vydane.Enums.TypPolozky)
                                             Case NETCore.Doklady.Vydane.Enums.TypPolozky.Polozka
                                                 ' Standardni Polozka

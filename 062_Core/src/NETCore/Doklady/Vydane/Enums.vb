@@ -190,8 +190,8 @@ Namespace NETCore.Doklady.Vydane.Enums
         Velkoobchod = 1001
         Maloobchod = 1002
         Pokladni = 1003
-            ''' <summary>Polozka zbozi (import EDI 023); nefakturovana polozka dodavatele (EDI automat 023).</summary>
-        Polozka = Zbozi
+            ''' <summary>Textova polozka importu EDI (023 ImportEDI, jako Text v EDIAutomater); nefakturovana polozka dodavatele (EDI automat 023).</summary>
+        Polozka = Text
         noninvoiced_item = 110
         ''' <summary>Bezna polozka zbozi vydejky (052 Add_Polozka_Zbozi ji zapisuje do ID_Typ a ctlPolozkyVydejky ji otevira jako zbozi).</summary>
         Bezny = Zbozi
