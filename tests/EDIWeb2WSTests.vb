@@ -22,7 +22,7 @@ Public Class EDIWeb2WSTests
     Private ReadOnly Code As String = "W2W-" & Guid.NewGuid.ToString("N").Substring(0, 8)
 
     ''' <summary>The services' ports follow the run's database port, so runs in several checkouts do not share one.</summary>
-    Private Shared Function Port(Optional n As Integer = 0) As Integer
+    Friend Shared Function Port(Optional n As Integer = 0) As Integer
         Return 24000 + (CInt(If(Environment.GetEnvironmentVariable("IXLEZA_SQL_PORT"), "14330")) Mod 1000) * 2 + n
     End Function
 

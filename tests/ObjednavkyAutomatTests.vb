@@ -6,7 +6,8 @@ Imports IxleZa.Objednavky
 ''' <summary>
 ''' 053's automatic supplier orders (frmAutomateOrders, opened by the order requests panel's Automat tool):
 ''' the open customer order items still to order are loaded as prepared orders per customer order and
-''' supplier (Core Objednavky.Automation.Supplier) and made into supplier orders linked to those items.
+''' supplier (Core Objednavky.Automation.Supplier), made into supplier orders linked to those items and
+''' sent to the supplier's service (stubs/Web2WS) under the supplier's codes.
 ''' </summary>
 <Collection("Start")>
 Public Class ObjednavkyAutomatTests
@@ -16,6 +17,7 @@ Public Class ObjednavkyAutomatTests
     Private ReadOnly IDProdukt As Integer
     Private ReadOnly IDObjednavka As Integer
     Private ReadOnly Language As Ixleza.Controls.TSaver.Languages = Ixleza.Controls.TSaver.ActiveLanguage
+    Private ReadOnly Store As String = IO.Path.Combine(IO.Path.GetTempPath, "web2ws_" & Guid.NewGuid.ToString("N"))
 
     Public Sub New(Fixture As StartFixture)
         Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
@@ -38,6 +40,8 @@ Public Class ObjednavkyAutomatTests
         Value("DELETE FROM OBJEDNAVKY WHERE ID IN (SELECT ID_Objednavka FROM OBJEDNAVKY_Polozky WHERE ID_Produkt=@ID); DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Produkt=@ID", IDProdukt)
         Value("DELETE FROM OBJEDNAVKY WHERE ID=@ID", IDObjednavka)
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'T053A-FILTR'")
+        Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt=@ID", IDDodavatel)
+        If IO.Directory.Exists(Store) Then IO.Directory.Delete(Store, True)
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", IDDodavatel)
     End Sub
 
@@ -55,9 +59,20 @@ Public Class ObjednavkyAutomatTests
         Return Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1").Rows.GetAllNonGroupByRows.Cast(Of UltraGridRow).ToList
     End Function
 
+    ''' <summary>
+    ''' The supplier is on the Web2WS service, where our T053A-FILTR is its EA7-P3 (minicross): the
+    ''' order's item carries that code, the service is asked for it and confirms the item.
+    ''' </summary>
     <Fact>
     Public Sub AutomateOrders_OrdersWhatTheCustomerStillNeedsFromTheSupplier()
         Dim IDPolozka = Item(4, 1)
+        IO.Directory.CreateDirectory(Store)
+        IO.File.WriteAllText(IO.Path.Combine(Store, "ucty.txt"), "zak1;heslo1")
+        IO.File.WriteAllText(IO.Path.Combine(Store, "sklad.txt"), "EA7-P3;;10;50;Filtr EA7")
+        Web2WS.Server.Start(EDIWeb2WSTests.Port, Store)
+        Value("UPDATE SYSTEM_Kontakty SET EDIAvailability=1, WEB2_URL=N'http://127.0.0.1:" & EDIWeb2WSTests.Port & "', WEB2_Login=N'zak1', WEB2_Pass=N'heslo1' WHERE ID=@ID", IDDodavatel)
+        Value("INSERT INTO SYSTEM_Kontakty_Cross (ID_Kontakt, ID_Produkt, Cizi_Kod, Cizi_Nazev) SELECT @ID, ID_Parent, N'EA7-P3', N'Filtr EA7' FROM SKLAD_Produkty WHERE ID=" & IDProdukt, IDDodavatel)
+        Core.NETCore.EDI.EDIOnline.SetNew(IxleZa.EDI.PCL.GetInterface)
         Using F As New frmAutomateOrders
             F.Show()
             Application.DoEvents()
@@ -66,10 +81,21 @@ Public Class ObjednavkyAutomatTests
             Assert.Equal(3D, CDec(Row.Cells("QTYRequested").Value))
             Assert.Equal("Test 053A Dodavatel", Row.Cells("SupplierName").Value)
 
-            ' The supplier has no EDI, so the order is made but not sent.
-            Click(F, "btnOdeslat")
-            Assert.Equal("Vytvořeno", Row.Cells("OrderState").Value)
-            Dim IDObj = CInt(Value("SELECT ID FROM OBJEDNAVKY WHERE ID_Typ=2 AND ID_Kontakt=@ID", IDDodavatel))
+            ' The service is called on the window's thread, without the windows' context (see EDIWeb2WSTests).
+            Dim Context = Threading.SynchronizationContext.Current
+            WindowsFormsSynchronizationContext.AutoInstall = False
+            Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+            Try
+                Click(F, "btnOdeslat")
+            Finally
+                WindowsFormsSynchronizationContext.AutoInstall = True
+                Threading.SynchronizationContext.SetSynchronizationContext(Context)
+            End Try
+            Assert.Equal("EA7-P3;;7;50;Filtr EA7", IO.File.ReadAllText(IO.Path.Combine(Store, "sklad.txt")).Trim)
+            Assert.Equal("Odesláno", Row.Cells("OrderState").Value)
+            Assert.Equal("OK", Row.Cells("OrderItemState").Value & "")
+            Dim IDObj = CInt(Value("SELECT ID FROM OBJEDNAVKY WHERE ID_Typ=2 AND Je_Odeslano=1 AND ID_Kontakt=@ID", IDDodavatel))
+            Assert.Equal("EA7-P3 Filtr EA7", Value("SELECT Cizi_Kod + ' ' + Cizi_Nazev FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", IDObj))
             Assert.Equal(3.0, CDbl(Value("SELECT P.Mnozstvi FROM OBJEDNAVKY_Polozky P JOIN OBJEDNAVKY_Polozky_Vazby V ON V.ID_Polozka=P.ID WHERE P.ID_Objednavka=@ID", IDObj)))
             Assert.Equal(IDPolozka, CInt(Value("SELECT V.ID_PolozkaOdberatele FROM OBJEDNAVKY_Polozky_Vazby V JOIN OBJEDNAVKY_Polozky P ON V.ID_Polozka=P.ID WHERE P.ID_Objednavka=@ID", IDObj)))
 

@@ -116,8 +116,10 @@ Public Class Supplier
     Private Function SendEDI(ByVal o As OrderRequestPreparedOrder) As InterfaceDefinition.ClassesWS.wsExchangeOrderRequestResponse3
         Dim Cislo As String = Dodavatele.Objednavka.Cislo(o.IDSupplierOrder)
         Dim Req As New OrderRequest(Cislo, "", Format(Now, "dd.MM.yyyy"))
+        Dim NasKod As Boolean = Partneri.Dodavatel.Dodavatel.EDIDontUseMinicross(o.IDSupplier)
         For Each Opt As OrderRequestItemOption In o.Items
-            Req.Items.Add(New OrderRequest.OrderRequestItem(Opt.IDSupplierOrderItem, Opt.Parent.GroupCode, Opt.Parent.GroupBrand, Opt.Qty,
+            Dim Kod As String = If(NasKod, Opt.Parent.GroupCode, Database.Scalar("SELECT isnull(Cizi_Kod,'') FROM OBJEDNAVKY_Polozky WHERE ID=@ID", "@ID", Opt.IDSupplierOrderItem) & "")
+            Req.Items.Add(New OrderRequest.OrderRequestItem(Opt.IDSupplierOrderItem, Kod, Opt.Parent.GroupBrand, Opt.Qty,
                                                            o.CustomerOrderNo, Opt.Parent.Branch, o.IDWarehouse.ToString, Opt.Parent.GroupCode, Opt.Parent.GroupBrand))
         Next
         Return EDI.EDIOnline.GetInterface.EDIOrderSendSpecial(Req, o.IDSupplier, o.IDBranch, OrderType, Cislo, False, False, -1)

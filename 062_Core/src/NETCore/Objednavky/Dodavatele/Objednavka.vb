@@ -78,13 +78,14 @@ Public Class Objednavka
     ''' <summary>
     ''' Prida do objednavky IDObjednavka polozku zbozi skupiny IDSkupina od dodavatele IDDodavatel
     ''' (produkt dodavatele se zalozi, neni-li), skladove karty IDKarta (-1 zadna), Mnozstvi kusu za
-    ''' cenu z ceniku dodavatele. Vraci ID polozky.
+    ''' cenu z ceniku dodavatele, s kodem a nazvem zbozi z minicrossu dodavatele. Vraci ID polozky.
     ''' </summary>
     Public Shared Function CreateItem(ByVal IDDodavatel As Integer, ByVal IDObjednavka As Integer, ByVal IDSkupina As Integer, ByVal IDKarta As Integer, Optional ByVal Mnozstvi As Double = 1) As Integer
         Dim IDProdukt As Integer = NETCore.Produkty.Produkt.GetID(IDSkupina, IDDodavatel, True)
         Dim Cena As Double = Partneri.Dodavatel.Cenik.Cena(IDSkupina, IDDodavatel)
-        Dim cm As New SqlCommand("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, ID_SkladKarta, Produkt_Text, Mnozstvi, Mnozstvi_Dodano, Mnozstvi_Zruseno, Cena_MJ_Cizi, Cena_MJ_PoSleve, Cena_Celkem_PoSleve) " &
-                                 "SELECT @O, @P, @K, isnull(Kod_Zbozi,''), @M, 0, 0, @C, @C, @C*@M FROM SKLAD_Produkty WHERE ID=@G; SELECT SCOPE_IDENTITY()", Database.Connection)
+        Dim Cross As Partneri.Minicross.Minicross = Partneri.Minicross.GetSupplierCodeFromIDSkupina(IDSkupina, IDDodavatel)
+        Dim cm As New SqlCommand("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, ID_SkladKarta, Produkt_Text, Mnozstvi, Mnozstvi_Dodano, Mnozstvi_Zruseno, Cena_MJ_Cizi, Cena_MJ_PoSleve, Cena_Celkem_PoSleve, Cizi_Kod, Cizi_Nazev) " &
+                                 "SELECT @O, @P, @K, isnull(Kod_Zbozi,''), @M, 0, 0, @C, @C, @C*@M, @CK, @CN FROM SKLAD_Produkty WHERE ID=@G; SELECT SCOPE_IDENTITY()", Database.Connection)
         Try
             cm.Parameters.AddWithValue("@O", IDObjednavka)
             cm.Parameters.AddWithValue("@P", IDProdukt)
@@ -92,6 +93,8 @@ Public Class Objednavka
             cm.Parameters.AddWithValue("@M", Mnozstvi)
             cm.Parameters.AddWithValue("@C", Cena)
             cm.Parameters.AddWithValue("@G", IDSkupina)
+            cm.Parameters.AddWithValue("@CK", Cross.CiziKod)
+            cm.Parameters.AddWithValue("@CN", Cross.CiziNazev)
             Return CInt(Val(cm.ExecuteScalar() & ""))
         Finally
             Database.Close(cm)
