@@ -190,8 +190,9 @@ Namespace NETCore.Doklady.Vydane.Enums
         Velkoobchod = 1001
         Maloobchod = 1002
         Pokladni = 1003
-            ''' <summary>Textova polozka importu EDI (023 ImportEDI, jako Text v EDIAutomater); nefakturovana polozka dodavatele (EDI automat 023).</summary>
+        ''' <summary>Textova polozka importu EDI (023 ImportEDI, jako Text v EDIAutomater).</summary>
         Polozka = Text
+        ''' <summary>Nefakturovana polozka dodavatele (EDI automat 023).</summary>
         noninvoiced_item = 110
         ''' <summary>Bezna polozka zbozi vydejky (052 Add_Polozka_Zbozi ji zapisuje do ID_Typ a ctlPolozkyVydejky ji otevira jako zbozi).</summary>
         Bezny = Zbozi
