@@ -59,20 +59,38 @@ Public Class ObjednavkyAutomatTests
         Return Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1").Rows.GetAllNonGroupByRows.Cast(Of UltraGridRow).ToList
     End Function
 
-    ''' <summary>
-    ''' The supplier is on the Web2WS service, where our T053A-FILTR is its EA7-P3 (minicross): the
-    ''' order's item carries that code, the service is asked for it and confirms the item.
-    ''' </summary>
-    <Fact>
-    Public Sub AutomateOrders_OrdersWhatTheCustomerStillNeedsFromTheSupplier()
-        Dim IDPolozka = Item(4, 1)
+    ''' <summary>The supplier is on the Web2WS service with the stock given, where our T053A-FILTR is its EA7-P3 (minicross).</summary>
+    Private Sub StartWeb2(Sklad As String)
         IO.Directory.CreateDirectory(Store)
         IO.File.WriteAllText(IO.Path.Combine(Store, "ucty.txt"), "zak1;heslo1")
-        IO.File.WriteAllText(IO.Path.Combine(Store, "sklad.txt"), "EA7-P3;;10;50;Filtr EA7")
+        IO.File.WriteAllText(IO.Path.Combine(Store, "sklad.txt"), Sklad)
         Web2WS.Server.Start(EDIWeb2WSTests.Port, Store)
         Value("UPDATE SYSTEM_Kontakty SET EDIAvailability=1, WEB2_URL=N'http://127.0.0.1:" & EDIWeb2WSTests.Port & "', WEB2_Login=N'zak1', WEB2_Pass=N'heslo1' WHERE ID=@ID", IDDodavatel)
         Value("INSERT INTO SYSTEM_Kontakty_Cross (ID_Kontakt, ID_Produkt, Cizi_Kod, Cizi_Nazev) SELECT @ID, ID_Parent, N'EA7-P3', N'Filtr EA7' FROM SKLAD_Produkty WHERE ID=" & IDProdukt, IDDodavatel)
         Core.NETCore.EDI.EDIOnline.SetNew(IxleZa.EDI.PCL.GetInterface)
+    End Sub
+
+    ''' <summary>Clicks "Vytvořit (odeslat)"; the service is called on the window's thread, without the windows' context (see EDIWeb2WSTests).</summary>
+    Private Shared Sub Send(F As Form)
+        Dim Context = Threading.SynchronizationContext.Current
+        WindowsFormsSynchronizationContext.AutoInstall = False
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+        Try
+            Click(F, "btnOdeslat")
+        Finally
+            WindowsFormsSynchronizationContext.AutoInstall = True
+            Threading.SynchronizationContext.SetSynchronizationContext(Context)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The order's item carries the supplier's code, the service is asked for it and confirms the item:
+    ''' the order is recorded as sent through EDI and its confirmed item locked.
+    ''' </summary>
+    <Fact>
+    Public Sub AutomateOrders_OrdersWhatTheCustomerStillNeedsFromTheSupplier()
+        Dim IDPolozka = Item(4, 1)
+        StartWeb2("EA7-P3;;10;50;Filtr EA7")
         Using F As New frmAutomateOrders
             F.Show()
             Application.DoEvents()
@@ -81,21 +99,12 @@ Public Class ObjednavkyAutomatTests
             Assert.Equal(3D, CDec(Row.Cells("QTYRequested").Value))
             Assert.Equal("Test 053A Dodavatel", Row.Cells("SupplierName").Value)
 
-            ' The service is called on the window's thread, without the windows' context (see EDIWeb2WSTests).
-            Dim Context = Threading.SynchronizationContext.Current
-            WindowsFormsSynchronizationContext.AutoInstall = False
-            Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
-            Try
-                Click(F, "btnOdeslat")
-            Finally
-                WindowsFormsSynchronizationContext.AutoInstall = True
-                Threading.SynchronizationContext.SetSynchronizationContext(Context)
-            End Try
+            Send(F)
             Assert.Equal("EA7-P3;;7;50;Filtr EA7", IO.File.ReadAllText(IO.Path.Combine(Store, "sklad.txt")).Trim)
             Assert.Equal("Odesláno", Row.Cells("OrderState").Value)
             Assert.Equal("OK", Row.Cells("OrderItemState").Value & "")
-            Dim IDObj = CInt(Value("SELECT ID FROM OBJEDNAVKY WHERE ID_Typ=2 AND Je_Odeslano=1 AND ID_Kontakt=@ID", IDDodavatel))
-            Assert.Equal("EA7-P3 Filtr EA7", Value("SELECT Cizi_Kod + ' ' + Cizi_Nazev FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", IDObj))
+            Dim IDObj = CInt(Value("SELECT ID FROM OBJEDNAVKY WHERE ID_Typ=2 AND Je_Odeslano=1 AND EDISent=1 AND EDISentUserID=1 AND EDISentDate IS NOT NULL AND ID_Kontakt=@ID", IDDodavatel))
+            Assert.Equal("EA7-P3 Filtr EA7 1 2 3", Value("SELECT Cizi_Kod + ' ' + Cizi_Nazev + ' ' + CAST(EDILocked AS nvarchar) + ' ' + CAST(EDISupplierState AS nvarchar) + ' ' + CAST(CAST(Objednano AS int) AS nvarchar) FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID", IDObj))
             Assert.Equal(3.0, CDbl(Value("SELECT P.Mnozstvi FROM OBJEDNAVKY_Polozky P JOIN OBJEDNAVKY_Polozky_Vazby V ON V.ID_Polozka=P.ID WHERE P.ID_Objednavka=@ID", IDObj)))
             Assert.Equal(IDPolozka, CInt(Value("SELECT V.ID_PolozkaOdberatele FROM OBJEDNAVKY_Polozky_Vazby V JOIN OBJEDNAVKY_Polozky P ON V.ID_Polozka=P.ID WHERE P.ID_Objednavka=@ID", IDObj)))
 
@@ -103,6 +112,20 @@ Public Class ObjednavkyAutomatTests
             Click(F, "NButton2")
             Assert.DoesNotContain(Rows(F), Function(r) CInt(r.Cells("IDOrderItem").Value) = IDPolozka)
         End Using
+    End Sub
+
+    ''' <summary>The service takes the request but makes no order (nothing in stock): the order is not marked sent.</summary>
+    <Fact>
+    Public Sub AutomateOrders_AnOrderTheSupplierRefusesIsNotMarkedSent()
+        Item(2, 0)
+        StartWeb2("EA7-P3;;0;50;Filtr EA7")
+        Using F As New frmAutomateOrders
+            F.Show()
+            Application.DoEvents()
+            Click(F, "NButton2")
+            Send(F)
+        End Using
+        Assert.Equal(0, CInt(Value("SELECT isnull(Je_Odeslano,0) + isnull(EDISent,0) FROM OBJEDNAVKY WHERE ID_Typ=2 AND ID_Kontakt=@ID", IDDodavatel)))
     End Sub
 
     <Fact>

@@ -77,7 +77,8 @@ Public Class Supplier
     End Sub
 
     ''' <summary>
-    ''' Zalozi pripravene objednavky u dodavatelu; s EDISend posle kazdou dodavateli s EDI. S
+    ''' Zalozi pripravene objednavky u dodavatelu; s EDISend posle kazdou dodavateli s EDI. Objednavku,
+    ''' kterou dodavatel zalozil, zapise jako odeslanou pres EDI (potvrzene polozky zamcene). S
     ''' RemoveIncorrectItems se polozky, ktere dodavatel v odpovedi nepotvrdil, z objednavky
     ''' odstrani (polozka odberatele se tak znovu nabidne k objednani).
     ''' </summary>
@@ -99,7 +100,11 @@ Public Class Supplier
                 Dodavatele.Objednavka.CommitOrderCreated(Session, o.IDSupplierOrder)
                 If EDISend AndAlso Partneri.Dodavatel.Dodavatel.EDIAvailability(o.IDSupplier) AndAlso EDI.EDIOnline.GetInterface IsNot Nothing Then
                     Response = SendEDI(o)
-                    If Response IsNot Nothing AndAlso Response.Status.Status = InterfaceDefinition.ClassesWS.wsReponseStatus.OK Then
+                    If Response IsNot Nothing AndAlso Response.Status.Status = InterfaceDefinition.ClassesWS.wsReponseStatus.OK AndAlso Response.Value IsNot Nothing AndAlso
+                       Response.Value.SupplierOrderStatus = OrderRequest.OrderRequestResponse3.OrderRequestResponseStatus._Created Then
+                        ' Jako rucni odeslani (023 frmOdeslatObjednavky); EDISaveResult cte jen polozky pozadavku.
+                        Dodavatele.Objednavka.EDISaveResult(o.IDSupplierOrder, RemoveIncorrectItems, OrderType <> InterfaceDefinition.Enums.DruhObjednavky.Bezna AndAlso OrderType <> InterfaceDefinition.Enums.DruhObjednavky.Stazena,
+                            New OrderRequest.OrderRequestResponse(-1, "", OrderRequest.OrderRequestResponse.OrderRequestResponseStatus._Created, Response.Value.CustomerRequest, ""))
                         Dodavatele.Objednavka.Odeslano(o.IDSupplierOrder) = True
                         If RemoveIncorrectItems Then RemoveRejected(Response)
                     End If
