@@ -32,7 +32,7 @@ Public Class AddPolozkaZapocet
         Me.iTypZobrazeni = Typ
         Select Case Typ
             Case Core.NETCore.Doklady.Ostatni.Enums.TypDkl.Pohledavky
-                Me.AX_Doklad1.ViewStavUhrady = Core.NETCore.Doklady.Vydane.Enums.StavUhrady.Uhrazeny
+                Me.AX_Doklad1.ViewStavUhrady = Core.NETCore.Doklady.Vydane.Enums.StavUhrady.Neuhrazeny
             Case Core.NETCore.Doklady.Ostatni.Enums.TypDkl.Obligace
                 Me.AX_Doklad1.ViewStavUhrady = Core.NETCore.Doklady.Vydane.Enums.StavUhrady.Neuhrazeny
         End Select
@@ -41,8 +41,8 @@ Public Class AddPolozkaZapocet
     End Sub
 
     ''' <summary>
-    ''' This constructor leaves the offset, contact and type at their defaults (-1, -1 and the
-    ''' enum's default value).
+    ''' This constructor reads the offset and type from the saved row and leaves the contact at
+    ''' its default (-1).
     ''' </summary>
     Public Sub New(ByVal ID As Integer, AddNewMode As Boolean)
         ' This call is required by the designer.
@@ -51,6 +51,15 @@ Public Class AddPolozkaZapocet
         Me.OpenMode = IIf(AddNewMode, Ixleza.Controls.Enums.OpenModeList.Add, Ixleza.Controls.Enums.OpenModeList.CheckAccess)
         Me.AddNewMode = AddNewMode
         Me.iID = ID
+        Divide = Core.Setting.SettingForMenaKurz.RateDivide
+        Dim cmdRow As New SqlClient.SqlCommand("SELECT ID_Typ, ID_Zapocet from DOKLADY_Zapocty where ID=@ID", Core.NETCore.Database.Connection)
+        cmdRow.Parameters.AddWithValue("@ID", ID)
+        Dim sdrRow As SqlClient.SqlDataReader = cmdRow.ExecuteReader
+        If sdrRow.Read Then
+            Me.iTypZobrazeni = CInt(Val(sdrRow("ID_Typ") & ""))
+            Me.iIDZapocet = CInt(Val(sdrRow("ID_Zapocet") & ""))
+        End If
+        Core.NETCore.Database.Close(sdrRow, cmdRow)
         Nacist()
         Loaded = True
     End Sub
