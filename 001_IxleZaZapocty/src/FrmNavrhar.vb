@@ -122,10 +122,10 @@ Public Class FrmNavrhar
 
         drD = cmD.ExecuteReader
         Do While drD.Read()
-            Dim Part As Double = GetCastkaDokladu(Val(drD.Item("ID") & ""), TypZobr.Pohledavky) * (-1)
+            Dim Part As Double = GetCastkaDokladu(Val(drD.Item("ID") & ""), TypZobr.Zavazky) * (-1)
             If SumTwo + Part < SumOne Then
                 Call AddItem(Val(drD.Item("ID") & ""), TypZobr.Zavazky)
-                SumTwo = SumTwo + GetCastkaDokladu(Val(drD.Item("ID") & ""), TypZobr.Zavazky)
+                SumTwo = SumTwo + GetCastkaDokladu(Val(drD.Item("ID") & ""), TypZobr.Zavazky) * (-1)
             End If
         Loop
         Database.Close(drD, cmD)
