@@ -371,9 +371,14 @@ Public Class FrmZapocet
     End Sub
 
     Private Sub FrmZapocet_OnPrintForm() Handles Me.OnPrintForm
-        ' Saves first so that the printout matches what the form shows. The print type follows the
-        ' same checkbox that is saved as ID_TypZapoctu.
-        Me.FrmZapocet_OnSaveForm()
+        ' Saves first, when saving is allowed and the form is valid, so that the printout matches
+        ' what the form shows. The print type follows the same checkbox that is saved as ID_TypZapoctu.
+        If Me.AcceptButtonEnabled Then
+            Dim bValid As Boolean = True
+            Me.FrmZapocet_OnValidateForm(bValid)
+            If Not bValid Then Exit Sub
+            Me.FrmZapocet_OnSaveForm()
+        End If
         Dim iDokl As Integer = 0
         If chkInterniZapocet.Checked = True Then iDokl = 22 Else iDokl = 23
         Core.Printing.UI.PrintDialog(iDokl, iID, "Zápočet", Me, Me.AX_Zakaznik1.IDKontakt)
@@ -424,6 +429,7 @@ Public Class FrmZapocet
 
                 cmdSQL = New SqlClient.SqlCommand("UPDATE DOKLADY SET Cislo_Dokladu=@Cislo_Dokladu, " & _
                                                                       "VariabilniSymbol=@VariabilniSymbol, " & _
+                                                                      "ID_Kontakt=@ID_Kontakt, " & _
                                                                       "Datum=" & Core.NETCore.Database.cSQLDat(Me.DT_Vystaveni.Value) & ", " & _
                                                                       "Datum_Splatnost=" & Core.NETCore.Database.cSQLDat(Me.DT_Splatnost.Value) & ", " & _
                                                                       "ID_FormaUhrady=" & Me.CboFormaUhrady.Value & ", " & _
@@ -440,6 +446,7 @@ Public Class FrmZapocet
                 cmdSQL.Parameters.AddWithValue("@Cislo_Dokladu", sCislo & "")
                 cmdSQL.Parameters.AddWithValue("@VariabilniSymbol", Core.Utils.UtilsString.ExtractNumbers(Trim(sCislo & ""), False) & "")
                 cmdSQL.Parameters.AddWithValue("@Poznamka", Trim(Me.TxtPoznamka.Text))
+                cmdSQL.Parameters.AddWithValue("@ID_Kontakt", Me.AX_Zakaznik1.IDKontakt)
                 cmdSQL.ExecuteNonQuery()
                 Core.NETCore.Database.Close(cmdSQL)
                 AddNewMode = False
