@@ -83,11 +83,13 @@ Public Class PCLZapocty
                 If Not System.Windows.Forms.Form.ActiveForm Is Nothing Then
                     If System.Windows.Forms.Form.ActiveForm.Modal Then
                         FormZapocet.ShowDialog(System.Windows.Forms.Form.ActiveForm)
+                        FormZapocet.Dispose()
                     Else
                         FormZapocet.Show(System.Windows.Forms.Form.ActiveForm)
                     End If
                 Else
                     FormZapocet.ShowDialog()
+                    FormZapocet.Dispose()
                 End If
             End If
         End If
