@@ -185,9 +185,9 @@ Public Class Synaptic_Zapocty_Doklady
         Try
             Select Case Me.TypZobrzaeni
                 Case Enums.TypDkl.PrijataPlatba
-                    e.Row.Cells("Castka_Puvodni").Value = Math.Abs(Database.cSysnum(e.Row.Cells("Castka_Puvodni").Value & ""))
+                    e.Row.Cells("Castka").Value = Math.Abs(Database.cSysnum(e.Row.Cells("Castka").Value & ""))
                 Case Enums.TypDkl.VydanaPlatba
-                    e.Row.Cells("Castka_Puvodni").Value = Math.Abs(Database.cSysnum(e.Row.Cells("Castka_Puvodni").Value & "")) * -1
+                    e.Row.Cells("Castka").Value = Math.Abs(Database.cSysnum(e.Row.Cells("Castka").Value & "")) * -1
                 Case Else
             End Select
         Catch ex As Exception
@@ -318,7 +318,7 @@ Public Class Synaptic_Zapocty_Doklady
     End Sub
 
     ''' <summary>
-    ''' Any failure in a tool action is swallowed here. Doklad and Uhrada act on the first selected
+    ''' Any failure in a tool action is reported here. Doklad and Uhrada act on the first selected
     ''' row only.
     ''' </summary>
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
@@ -340,6 +340,7 @@ Public Class Synaptic_Zapocty_Doklady
                     Core.Uhrady.Uhrada.UHRADY_Show(Me.Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "")
             End Select
         Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
 
     End Sub
