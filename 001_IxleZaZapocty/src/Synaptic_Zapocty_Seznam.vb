@@ -577,8 +577,9 @@ Public Class Synaptic_Zapocty_Seznam
 
             End Select
 
-        Catch
-
+        Catch ex As Exception
+            Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress()
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
@@ -614,8 +615,8 @@ Public Class Synaptic_Zapocty_Seznam
                 Case Is = "Prilohy"
                     Me.Files_Attached1.Nacist(Me.DocumentGrid.SelectedID, Core.IO.Files.Enums.AttachDocType.Dokument)
             End Select
-        Catch
-
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
