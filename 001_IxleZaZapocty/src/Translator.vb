@@ -451,12 +451,13 @@ Public Class Translator
     ''' "&lt;LS:" keep their current Text.
     ''' </summary>
     Public Shared Sub TranslateContainer(ByVal container As Windows.Forms.Control)
-        ' Any exception is swallowed and ends the loop for this container only. Siblings after
-        ' the failing control keep their old text, and no error is shown. Each recursive call
-        ' has its own Try, so a failure inside a child container does not stop the parent's
-        ' loop.
-        Try
-            For Each MyControl As Windows.Forms.Control In container.Controls
+        ' An exception on one control does not stop the loop. Siblings after the failing
+        ' control are still translated, and the first exception is thrown to the caller once
+        ' the loop ends. A failure inside a child container reaches the parent's loop the same
+        ' way, so the parent still finishes its own siblings.
+        Dim firstError As Exception = Nothing
+        For Each MyControl As Windows.Forms.Control In container.Controls
+            Try
                 ' Ellipsis trimming is set on every ILabel and IStandardButton, tagged or not.
                 ' Text too long for the control then ends with a trailing ellipsis.
                 If TypeOf (MyControl) Is Ixleza.Controls.ILabel Then
@@ -466,11 +467,10 @@ Public Class Translator
                     DirectCast(MyControl, Ixleza.Controls.IStandardButton).Appearance.TextTrimming = Infragistics.Win.TextTrimming.EllipsisCharacter
                 End If
                 If Not MyControl.Tag Is Nothing Then
-                    ' Tag is an Object, so Contains is resolved at run time. A Tag that is not
-                    ' a string and has no Contains member throws here, and the Try above then
-                    ' skips the remaining siblings. Only the "<LS:" prefix is checked; the
+                    ' Tag is an Object, so only a string Tag is checked for a key; any other
+                    ' Tag keeps the current Text. Only the "<LS:" prefix is checked; the
                     ' closing "#>" is not needed for a match.
-                    If MyControl.Tag.Contains("<LS:") Then
+                    If TypeOf MyControl.Tag Is String AndAlso DirectCast(MyControl.Tag, String).Contains("<LS:") Then
                         MyControl.Text = LocalizedStringByKey(MyControl.Tag)
                     End If
                 End If
@@ -480,9 +480,11 @@ Public Class Translator
                 If MyControl.Controls.Count > 0 AndAlso Not (TypeOf (MyControl) Is System.Windows.Forms.UserControl) Then
                     TranslateContainer(MyControl)
                 End If
-            Next
-        Catch
-        End Try
+            Catch ex As Exception
+                If firstError Is Nothing Then firstError = ex
+            End Try
+        Next
+        If firstError IsNot Nothing Then Throw firstError
 
     End Sub
 
