@@ -85,6 +85,7 @@ Public Class Add_Zasilka_Dodavatel
                 commandSql.Parameters.AddWithValue("@Poznamka", Trim(TytPoznamka.Text))
                 commandSql.ExecuteNonQuery()
                 NETCore.Database.Close(commandSql)
+                AddNewMode = False
         End Select
 
         ' Rereads the sent state after saving, so the labels and controls match the row.
@@ -168,6 +169,7 @@ Public Class Add_Zasilka_Dodavatel
 
     Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
         ' Saves first, so the print form, which loads by ID, sees the current edits.
+        If Not ValidateForm() Then Exit Sub
         Ulozit()
 
         Dim PrintForm As New TiskZasilkaDodavatel
@@ -192,7 +194,7 @@ Public Class Add_Zasilka_Dodavatel
     End Sub
 
     Private Sub NacistZamek()
-        Dim SelectCommand As SqlClient.SqlCommand = New SqlClient.SqlCommand("SELECT Podepsano,Podepsano_IDUzivatel,Podepsano_Datum  from ZASILKY_DODAVATEL where ID=" & iIDZasilka, NETCore.Database.Connection)
+        Dim SelectCommand As SqlClient.SqlCommand = New SqlClient.SqlCommand("SELECT Podepsano,Podepsano_IDUzivatel,Podepsano_Datum,Datum  from ZASILKY_DODAVATEL where ID=" & iIDZasilka, NETCore.Database.Connection)
         Dim SelectReader As SqlClient.SqlDataReader = SelectCommand.ExecuteReader()
         If SelectReader.Read = True Then
 
@@ -206,7 +208,7 @@ Public Class Add_Zasilka_Dodavatel
             Else
                 'zadani je odemceno
                 LblOdeslal.Text = "<---<není>--->"
-                LblDatum.Text = "<---<není>--->"
+                LblDatum.Text = Trim(SelectReader("Datum") & "")
                 EnableCtrl()
             End If
 
@@ -218,23 +220,23 @@ Public Class Add_Zasilka_Dodavatel
 
     Private Sub EnableCtrl()
 
-        TxtCisloDodavatele.Enabled = False
-
-
-        AX_Zakaznik1.ViewClearButton = False
-        AX_Zakaznik1.ViewAddButton = False
-        AX_Zakaznik1.ViewHledani = False
-        nm_Baliky.Enabled = False
-
-    End Sub
-
-    Private Sub DisableCtrl()
         TxtCisloDodavatele.Enabled = True
+
 
         AX_Zakaznik1.ViewClearButton = True
         AX_Zakaznik1.ViewAddButton = True
         AX_Zakaznik1.ViewHledani = True
         nm_Baliky.Enabled = True
+
+    End Sub
+
+    Private Sub DisableCtrl()
+        TxtCisloDodavatele.Enabled = False
+
+        AX_Zakaznik1.ViewClearButton = False
+        AX_Zakaznik1.ViewAddButton = False
+        AX_Zakaznik1.ViewHledani = False
+        nm_Baliky.Enabled = False
 
     End Sub
 
