@@ -35,11 +35,14 @@ Public Class SupplierShipmentManager
             Dim cmd As New SqlClient.SqlCommand("SELECT ID from ZASILKY_DODAVATEL_Polozky where ID_Zasilka=@ID", Core.NETCore.Database.Connection)
             cmd.Parameters.AddWithValue("@ID", ID)
             Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
-            Do While dr.Read
-                ' True skips the per-item DELETE; the whole set is deleted below.
-                DeleteItem(CInt(dr("ID")), True)
-            Loop
-            Core.NETCore.Database.Close(dr, cmd)
+            Try
+                Do While dr.Read
+                    ' True skips the per-item DELETE; the whole set is deleted below.
+                    DeleteItem(CInt(dr("ID")), True)
+                Loop
+            Finally
+                Core.NETCore.Database.Close(dr, cmd)
+            End Try
 
             ' Items are deleted before the shipment row, so none is left referring to a removed
             ' shipment.
