@@ -280,7 +280,7 @@ Public Class Translator
                                           "Potwierdź", "", "", "", "", "", ""}(ActiveLanguage)
                 Case 75  'Zrušit
                     Return New String() {"Zrušit",
-                                          "Usuń", "", "", "", "", "", ""}(ActiveLanguage)
+                                          "Anuluj", "", "", "", "", "", ""}(ActiveLanguage)
                 Case 76  'Zavřít
                     Return New String() {"Zavřít",
                                           "Zamknij", "", "", "", "", "", ""}(ActiveLanguage)
