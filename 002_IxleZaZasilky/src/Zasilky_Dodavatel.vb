@@ -267,8 +267,9 @@ Public Class Zasilky_Dodavatel
             End If
         End If
         Try
-            Edit()
-        Catch
+            SupplierShipmentManager.Open(CInt(Val(rowUI.Row.Cells("ID").Value)))
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 #End Region
