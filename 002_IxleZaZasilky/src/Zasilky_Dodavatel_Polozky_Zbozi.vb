@@ -219,8 +219,8 @@ Partial Public Class Zasilky_Dodavatel_Polozky_Zbozi
             If dd.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Nacist()
             End If
-        Catch
-
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
     Private Sub Edit()
@@ -232,8 +232,8 @@ Partial Public Class Zasilky_Dodavatel_Polozky_Zbozi
             If dd.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Nacist()
             End If
-        Catch
-
+        Catch ex As Exception
+            If Grd.Selected.Rows.Count > 0 Then ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
     Private Sub Delete()
