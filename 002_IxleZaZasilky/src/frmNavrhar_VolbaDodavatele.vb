@@ -19,7 +19,8 @@ Public Class FrmNavrhar_VolbaDodavatele
                 ' IDKontakt starts at -1 from the designer, so OK is accepted only once a contact
                 ' has been picked.
                 If AX_Zakaznik1.IDKontakt <> -1 Then
-                    Me.Close()
+                    ' A contact is chosen, so the close already under way goes ahead.
+                    e.Cancel = False
                 Else
                     ' Cancelling the close keeps the dialog open so a contact can still be chosen.
                     e.Cancel = True
