@@ -52,10 +52,10 @@ Module API
         Public Function HiWord(ByVal dw As Long) As Integer
 
             If (dw And &H80000000) Then
-                HiWord = (dw \ 65535) - 1
+                HiWord = (dw And &HFFFF0000) \ 65536
             Else
                 ' Return the value part of the result. 
-                HiWord = dw \ 65535
+                HiWord = dw \ 65536
             End If
         End Function
 
