@@ -47,8 +47,10 @@ Public Class IMDIFormMenuHolder
         End Set
     End Property
 
+    Private Shared ReadOnly BaseBg As Image = My.Resources.base_bg
+
     Private Sub IMDIFormMenuHolder_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout
-        Me.BackgroundImage = My.Resources.base_bg
+        Me.BackgroundImage = BaseBg
         ' The padding keeps docked children clear of the 72 px header band and the 10 px bottom
         ' band drawn in Paint.
         Me.Padding = New Padding(0, 72, 0, 10)
@@ -60,7 +62,7 @@ Public Class IMDIFormMenuHolder
         End Using
         ' The header is drawn as a left cap at x = 0, a middle texture tiled from x = 30 across
         ' the 72 px band, and a right cap aligned to the right edge.
-        Using B = New TextureBrush(My.Resources.S_menu_search_middle, Drawing2D.WrapMode.TileFlipX)
+        Using M = My.Resources.S_menu_search_middle, B = New TextureBrush(M, Drawing2D.WrapMode.TileFlipX)
             e.Graphics.FillRectangle(B, New Rectangle(New Point(30, 0), New Size(Me.Width - 30, 72)))
         End Using
         Using B = My.Resources.S_menu_search_right
@@ -68,7 +70,7 @@ Public Class IMDIFormMenuHolder
         End Using
         ' A 3 px strip and the lower-left image are drawn at Height - 10, inside the bottom
         ' padding band.
-        Using B = New TextureBrush(My.Resources.S_menu_search_middle, Drawing2D.WrapMode.TileFlipX)
+        Using M = My.Resources.S_menu_search_middle, B = New TextureBrush(M, Drawing2D.WrapMode.TileFlipX)
             e.Graphics.FillRectangle(B, New Rectangle(New Point(4, Me.Height - 10), New Size(Me.Width - 4, 3)))
         End Using
         Using B = My.Resources.S_menu_search2
@@ -91,8 +93,10 @@ Public Class IMDIFormMenuHolder
         Return TextFormatFlags.VerticalCenter Or TextFormatFlags.WordEllipsis
     End Function
 
+    Private Shared ReadOnly CaptionFont As New Font("Calibri", 12, FontStyle.Regular, GraphicsUnit.Point)
+
     Private Function GetFont() As Font
-        Return New Font("Calibri", 12, FontStyle.Regular, GraphicsUnit.Point)
+        Return CaptionFont
     End Function
 
 End Class
@@ -129,10 +133,11 @@ Public Class IMDIFormStatusBar
         ' The height is forced to 32 on every layout. The separator lines and badge positions in
         ' Paint assume this height.
         Me.Height = 32
-        Me.BackgroundImage = My.Resources.status_bg
+        Me.BackgroundImage = StatusBg
         SetSize()
     End Sub
 
+    Private Shared ReadOnly StatusBg As Image = My.Resources.status_bg
     Private IsOnline As Boolean = False
     Private IsOnlineText As String = "Status info"
     Private VersionInfo As String = "Version xx.xx.xxxx"
@@ -313,8 +318,10 @@ Public Class IMDIFormStatusBar
         Return TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.WordEllipsis
     End Function
 
+    Private Shared ReadOnly StatusFont As New Font("Calibri", 9, FontStyle.Regular, GraphicsUnit.Point)
+
     Private Function GetFont() As Font
-        Return New Font("Calibri", 9, FontStyle.Regular, GraphicsUnit.Point)
+        Return StatusFont
     End Function
 
 
@@ -397,7 +404,7 @@ Public Class IMDIFormStatusBarProgress
                 Dim Progress = CInt(((RG.Width - 2) + 0) / 100 * .Value)
                 Dim RGPriority As New Rectangle(RG.X + 1, RG.Y + 1, Progress, RG.Height - 1)
                 Dim B As New SolidBrush(Color.White)
-                Using P
+                Using B
                     e.Graphics.FillRectangle(B, RGPriority)
                 End Using
                 Using F As New Font("Calibri", 9, FontStyle.Regular, GraphicsUnit.Point)
@@ -449,8 +456,10 @@ Public Class IMDIFormStatusBarProgress
     End Property
 
 
+    Private Shared ReadOnly StatusBg As Image = My.Resources.status_bg
+
     Private Sub Me_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout
-        Me.BackgroundImage = My.Resources.status_bg
+        Me.BackgroundImage = StatusBg
     End Sub
 
     Public Sub New()
