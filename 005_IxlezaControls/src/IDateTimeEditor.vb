@@ -85,7 +85,7 @@ Public Class IDateTimeEditor
 
     Private Sub ILabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If EnableTranslationMode = TSaver.TranslatorMode._TranslateOnDemand Then
-            If AutoTranslate Then
+            If AutoTranslate And Not DynamicValue Then
                 If e.Button = Windows.Forms.MouseButtons.Left And Control.ModifierKeys = Keys.Control Then
                     Dim ota As New frmTranslator(Me, "nulltext", OriginValue)
                     If ota.ShowDialog() = Windows.Forms.DialogResult.OK Then
