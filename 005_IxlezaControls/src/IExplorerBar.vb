@@ -228,7 +228,7 @@ Public Class IExplorerBar
                         trans.Dispose()
                     End If
                 Else
-                    If AutoTranslate And e.Button = Windows.Forms.MouseButtons.Left And Control.ModifierKeys = Keys.Control Then
+                    If e.Button = Windows.Forms.MouseButtons.Left And Control.ModifierKeys = Keys.Control Then
                         MsgBox("Dynamic control. Can't be translated outside a code.")
                     End If
                 End If
@@ -252,7 +252,7 @@ Public Class IExplorerBar
                         trans.Dispose()
                     End If
                 Else
-                    If AutoTranslate And e.Button = Windows.Forms.MouseButtons.Left And Control.ModifierKeys = Keys.Control Then
+                    If e.Button = Windows.Forms.MouseButtons.Left And Control.ModifierKeys = Keys.Control Then
                         MsgBox("Dynamic control. Can't be translated outside a code.")
                     End If
                 End If
