@@ -74,7 +74,14 @@ Public Class IForm
             If TSaver.EnableTranslationMode = TSaver.TranslatorMode._TranslateOnDemand Then
                 Dim f As New frmTranslator(Me, "FormCaption", Text)
                 ' Only after OK is the caption reloaded for the active language.
-                If f.ShowDialog = DialogResult.OK Then Text = TSaver.LoadObjectOnDemand(Me, "FormCaption", Text, TSaver.ActiveLanguage, True)
+                If f.ShowDialog = DialogResult.OK Then
+                    Suspended = True
+                    Try
+                        Text = TSaver.LoadObjectOnDemand(Me, "FormCaption", Text, TSaver.ActiveLanguage, True)
+                    Finally
+                        Suspended = False
+                    End Try
+                End If
                 f.Dispose()
             End If
         End If
@@ -116,6 +123,7 @@ Public Class IForm
                 End Select
             End If
         Catch ex As Exception
+            Suspended = False
             MsgBox("Translation in IForm control: " & ex.ToString)
         End Try
     End Sub
@@ -336,13 +344,13 @@ Public Class IForm
 
         Private Sub iOwner_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles iOwner.FormClosing
             If iOwner.MdiParent IsNot Nothing Then
-                ' The loop ends only because ChildFormClosing removes each closed form from the
-                ' list.
-                While ChildForms.Count > 0
+                ' Each child is asked to close once. ChildFormClosing removes each closed form from
+                ' the list, and a child that cancels its closing stays in it.
+                For Each cf As IForm In ChildForms.ToArray()
                     ' Listeners of OnClose see Cancel for forms closed this way.
-                    ChildForms(0).DialogResult = DialogResult.Cancel
-                    ChildForms(0).Close()
-                End While
+                    cf.DialogResult = DialogResult.Cancel
+                    cf.Close()
+                Next
             End If
         End Sub
 
