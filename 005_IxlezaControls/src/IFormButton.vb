@@ -58,7 +58,7 @@ Public Class IFormButton
     End Sub
     Private Sub ILabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If TSaver.EnableTranslationMode = TSaver.TranslatorMode._TranslateOnDemand Then
-            If AutoTranslate Then
+            If AutoTranslate And Not Me.DynamicValue Then
                 ' The modifiers must be exactly Control, so Ctrl+Shift or Ctrl+Alt clicks do
                 ' nothing here.
                 If e.Button = Windows.Forms.MouseButtons.Left And Form.ModifierKeys = Keys.Control Then
@@ -369,7 +369,9 @@ Public Class IFormButton
         ' Width 100 with an icon the text gets x 22 and width 72. Without an icon it gets x 6 and
         ' width 88.
         rectText = New Rectangle(6 + rectIcon.Width, 0, Me.Width - rectIcon.Width - 12, 28)
-        TextRenderer.DrawText(e.Graphics, Me.Text, GetFont(), rectText, clr, GetFlags())
+        Using fnt As Font = GetFont()
+            TextRenderer.DrawText(e.Graphics, Me.Text, fnt, rectText, clr, GetFlags())
+        End Using
     End Sub
 
     Private Function GetFlags() As TextFormatFlags
