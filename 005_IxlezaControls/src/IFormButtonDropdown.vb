@@ -81,7 +81,7 @@ Public Class IFormButtonDropdown
         IsPressed = True
         Invalidate()
         ' ShowPopup receives a screen point.
-        iTools.ShowPopup(iToolsKey, Me, PointToScreen(New Point(Me.MyButton.Location.X, Me.Location.Y + Me.Height)))
+        iTools.ShowPopup(iToolsKey, Me, PointToScreen(New Point(Me.MyButton.Location.X, Me.ClientSize.Height)))
     End Sub
 
     Private Sub CaptionButton_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles MyButton.MouseUp
