@@ -60,7 +60,7 @@ Public Class IFormButtonDropdownMini
         IsPressed = True
         Invalidate()
         ' The popup point is converted to screen coordinates before ShowPopup.
-        iTools.ShowPopup(iToolsKey, Me, PointToScreen(New Point(Me.Location.X, Me.Location.Y + Me.Height)))
+        iTools.ShowPopup(iToolsKey, Me, PointToScreen(New Point(0, Me.Height)))
     End Sub
 
     Private Sub CaptionButton_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
