@@ -130,8 +130,10 @@ Public Class IFormMainBarCustomMenu
     Public Function RG(ByVal Left As Integer, ByVal Top As Integer, ByVal Height As Integer) As Rectangle
         Dim ButtonSpace As Integer = IIf(IsDropDown, ButtonSize, 0)
         Dim TextSpace As Integer = TextPadding
-        Dim WidthSpace As Integer = (TextSpace + TextRenderer.MeasureText(Text, Font).Width + TextPadding) + ButtonSpace
-        Return New Rectangle(Left, Top, WidthSpace, Height)
+        Using mFont As Font = Font
+            Dim WidthSpace As Integer = (TextSpace + TextRenderer.MeasureText(Text, mFont).Width + TextPadding) + ButtonSpace
+            Return New Rectangle(Left, Top, WidthSpace, Height)
+        End Using
     End Function
 
     ''' <summary>
