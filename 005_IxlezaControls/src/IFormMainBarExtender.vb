@@ -8,12 +8,14 @@ Public Class IFormMainBarExtender
     Inherits System.Windows.Forms.Panel
     Implements Infragistics.Win.UltraWinDock.IDockingArea
 
+    Private ReadOnly _grayBg As Image = My.Resources.gray_bg
+
     Public Sub New()
         MyBase.New()
 
         Me.DoubleBuffered = True
         Me.BackgroundImageLayout = ImageLayout.Tile
-        Me.BackgroundImage = My.Resources.gray_bg
+        Me.BackgroundImage = _grayBg
         Me.Padding = New System.Windows.Forms.Padding(10)
     End Sub
 
@@ -23,7 +25,7 @@ Public Class IFormMainBarExtender
     ''' </summary>
     Private Sub IFormMainBar_Layout(sender As System.Object, e As System.Windows.Forms.LayoutEventArgs) Handles MyBase.Layout
         Me.BackgroundImageLayout = ImageLayout.Tile
-        Me.BackgroundImage = My.Resources.gray_bg
+        Me.BackgroundImage = _grayBg
     End Sub
 
     Private Sub IFormMainBarExtender_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
