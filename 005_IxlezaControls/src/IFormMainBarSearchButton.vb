@@ -277,7 +277,9 @@ Public Class IFormMainBarSearchButton
         ' The text band starts at 6 plus the icon width, with 6 px margins on both sides. Example:
         ' Width 100 with an icon gives x = 22, width 72. Without an icon it gives x = 6, width 88.
         Dim rText As New Rectangle(6 + iRecImage.Width, 0, Me.Width - iRecImage.Width - 12, 28)
-        TextRenderer.DrawText(e.Graphics, Text, GetFont, rText, textcolor, GetFlags)
+        Using textFont As Font = GetFont()
+            TextRenderer.DrawText(e.Graphics, Text, textFont, rText, textcolor, GetFlags)
+        End Using
         '   use DrawText() for AA text
     End Sub
 
