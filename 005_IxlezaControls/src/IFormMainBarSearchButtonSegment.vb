@@ -105,7 +105,7 @@ Public Class IFormMainBarSearchButtonSegment
         End If
 
         ' Height is added to Y so the popup opens below the segment rather than over it.
-        iTools.ShowPopup(iToolsKey, Me, PointToScreen(New Point(MyButton.Location.X, Location.Y + Height)))
+        iTools.ShowPopup(iToolsKey, Me, PointToScreen(New Point(MyButton.Location.X, Height)))
 
         ' The pressed look is not cleared on MouseUp. It stays until the toolbar reports the
         ' drop-down closed.
