@@ -40,7 +40,9 @@ Public Class IFormNavigatorDrawFilter
 						' Anti-aliasing is set only for the count and reset afterwards, so later
 						' drawing on the same Graphics is unaffected.
 						drawParams.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
-						drawParams.Graphics.DrawString(groupHeaderUIElement.Group.Items.Count, Me.GetFont(), numFont, drawRectangleF, strFormatProperty)
+						Using countFont As Font = Me.GetFont()
+							drawParams.Graphics.DrawString(groupHeaderUIElement.Group.Items.Count, countFont, numFont, drawRectangleF, strFormatProperty)
+						End Using
 					End Using
 				End Using
 
@@ -77,7 +79,7 @@ Public Class IFormNavigatorDrawFilter
 					drawParams.DrawImage(CType(arrow, Image), itemCount, False, Nothing)
 				End Using
 				Using iFlowPen As New Pen(Color.FromArgb(227 - 12, 227 - 12, 227 - 12))
-					drawParams.Graphics.DrawLine(iFlowPen, New Point(itemElement.Rect.X, itemElement.RectInsideBorders.Y - 1), New Point(itemElement.Rect.Width, itemElement.Rect.Y - 1))
+					drawParams.Graphics.DrawLine(iFlowPen, New Point(itemElement.Rect.X, itemElement.Rect.Y - 1), New Point(itemElement.Rect.Width, itemElement.Rect.Y - 1))
 					drawParams.Graphics.DrawLine(iFlowPen, New Point(itemElement.Rect.X, itemElement.Rect.Y + itemElement.Rect.Height - 1), New Point(itemElement.Rect.Width, itemElement.Rect.Y + itemElement.Rect.Height - 1))
 				End Using
 			Else
@@ -107,7 +109,7 @@ Public Class IFormNavigatorDrawFilter
 			drawParams.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.ClearTypeGridFit
 			Return DrawPhase.AfterDrawElement
 		End If
-		Return DrawPhase.BeforeDrawChildElements
+		Return DrawPhase.None
 	End Function
 
 	''' <summary>
