@@ -66,7 +66,7 @@ Public Class IGroupBox
 
     Private Sub ILabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If EnableTranslationMode <> TranslatorMode._TranslateOnDemand Then Return
-        If AutoTranslate Then
+        If AutoTranslate And Not DynamicValue Then
             ' Ctrl+left-click opens the translator on the original caption, then shows the saved
             ' text for the active language.
             If e.Button = Windows.Forms.MouseButtons.Left And Control.ModifierKeys = Keys.Control Then
