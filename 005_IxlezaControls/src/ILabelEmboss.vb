@@ -128,17 +128,19 @@ Partial Public Class ILabelEmboss
         Dim iRectEmboss As Rectangle = New Rectangle(New Point(CInt(iRectNormal.Location.X + iXOffset), CInt(iRectNormal.Location.Y + iYOffset)), New Size(CInt(iRectNormal.Size.Width - iXOffset), CInt(iRectNormal.Size.Height - iYOffset)))
         ' Down draws the emboss color at the offset rectangle first, then ForeColor at the normal
         ' one on top. UP swaps the positions. ForeColor is drawn last in both modes.
-        Select Case iMode
-            Case EmbossModeList.Down
-                'First draw the text
-                TextRenderer.DrawText(pe.Graphics, iCaption, GetFont, iRectEmboss, iEmossColor, GetFlags)
-                TextRenderer.DrawText(pe.Graphics, iCaption, GetFont, iRectNormal, Appearance.ForeColor, GetFlags)
+        Using iFont As Font = GetFont()
+            Select Case iMode
+                Case EmbossModeList.Down
+                    'First draw the text
+                    TextRenderer.DrawText(pe.Graphics, iCaption, iFont, iRectEmboss, iEmossColor, GetFlags)
+                    TextRenderer.DrawText(pe.Graphics, iCaption, iFont, iRectNormal, Appearance.ForeColor, GetFlags)
 
-            Case EmbossModeList.UP
-                'First draw the text
-                TextRenderer.DrawText(pe.Graphics, iCaption, GetFont, iRectNormal, iEmossColor, GetFlags)
-                TextRenderer.DrawText(pe.Graphics, iCaption, GetFont, iRectEmboss, Appearance.ForeColor, GetFlags)
-        End Select
+                Case EmbossModeList.UP
+                    'First draw the text
+                    TextRenderer.DrawText(pe.Graphics, iCaption, iFont, iRectNormal, iEmossColor, GetFlags)
+                    TextRenderer.DrawText(pe.Graphics, iCaption, iFont, iRectEmboss, Appearance.ForeColor, GetFlags)
+            End Select
+        End Using
 
     End Sub
 
@@ -250,7 +252,9 @@ Partial Public Class ILabelEmboss
     ''' </summary>
     Private Sub ILabelEmboss_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         If AutoSize Then
-            Me.Width = TextRenderer.MeasureText(iCaption, GetFont(), Me.Size, GetFlags()).Width + (Me.Padding.Width * 2)
+            Using iFont As Font = GetFont()
+                Me.Width = TextRenderer.MeasureText(iCaption, iFont, Me.Size, GetFlags()).Width + (Me.Padding.Width * 2)
+            End Using
         End If
     End Sub
 End Class
