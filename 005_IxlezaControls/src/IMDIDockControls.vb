@@ -221,6 +221,7 @@ Namespace CreationFilters
             Dim g As Graphics = Nothing
             Try
                 If TypeOf parent Is Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroupHeaderUIElement Then
+                    g = parent.Control.CreateGraphics()
                     g.DrawLine(New Pen(Brushes.Crimson), 1, 1, 10, 10)
 
                     parent.Draw(g, parent.RectInsideBorders, True, Infragistics.Win.AlphaBlendMode.Disabled)
@@ -228,6 +229,8 @@ Namespace CreationFilters
 
             Catch ex As Exception
                 MsgBox(ex.ToString)
+            Finally
+                If g IsNot Nothing Then g.Dispose()
             End Try
         End Sub
 
