@@ -63,7 +63,7 @@ Public Class IMDIDockableControl : Inherits System.Windows.Forms.UserControl : I
                         TSaver.TranslatorMode._ShowTranslated,
                         TSaver.TranslatorMode._TranslateOnDemand
 
-                        TextCaption = TSaver.LoadObject(Me, "TextCaption", TextCaption)
+                        TextCaption = TSaver.LoadObject(Me, "TextCaption", OriginValue)
 
                     ' In this mode the current caption is saved and the displayed text is left
                     ' unchanged.
