@@ -207,6 +207,8 @@ Public Class IMDIFormCaption
     ''' unchanged.
     ''' </summary>
     Private Sub IMDIFormCaption_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick
+        ' A left double-click is already handled in me_MouseDown.
+        If TypeOf e Is MouseEventArgs AndAlso DirectCast(e, MouseEventArgs).Button = MouseButtons.Left Then Exit Sub
         If Me.Parent IsNot Nothing Then
             If TypeOf Me.Parent Is IForm Then
                 Dim form As IForm = Me.Parent
@@ -224,7 +226,7 @@ Public Class IMDIFormCaption
         ' Height is forced back to 32 on every layout pass. The caption buttons draw their images
         ' 32 px high.
         Me.Height = 32
-        Me.BackgroundImage = My.Resources.FormHeader_bg
+        If Me.BackgroundImage Is Nothing Then Me.BackgroundImage = My.Resources.FormHeader_bg
         ' The 120 px left padding keeps docked buttons clear of the logo painted at x 15 to 85.
         Me.Padding = New Padding(120, 0, 0, 0)
     End Sub
@@ -299,11 +301,11 @@ Public Class IMDIFormCaption
 #Region "Nadpis"
     Private ReadOnly Property RGCaption() As Rectangle
         Get
-            ' The free strip between the right edge of BtnUser and the left edge of BtnSettings.
-            ' This is the same as BtnSettings.Left - BtnUser.Right. Example: Width 1200, BtnUser
-            ' ending at 600, BtnSettings at 1000 gives (1200 - 600) - (1200 - 1000) = 400 px. Both
+            ' The free strip between the right edge of BtnUser and the left edge of BtnLangSelect.
+            ' This is the same as BtnLangSelect.Left - BtnUser.Right. Example: Width 1200, BtnUser
+            ' ending at 600, BtnLangSelect at 1000 gives (1200 - 600) - (1200 - 1000) = 400 px. Both
             ' buttons must already be laid out for this to be meaningful.
-            Return New Rectangle(BtnUser.Left + BtnUser.Width, 0, ((Me.Width - (BtnUser.Left + BtnUser.Width)) - (Me.Width - BtnSettings.Left)), Me.Height)
+            Return New Rectangle(BtnUser.Left + BtnUser.Width, 0, ((Me.Width - (BtnUser.Left + BtnUser.Width)) - (Me.Width - BtnLangSelect.Left)), Me.Height)
         End Get
     End Property
     Public Property MenuBranchText As String
