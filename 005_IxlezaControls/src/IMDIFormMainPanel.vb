@@ -445,7 +445,7 @@ Public Class IMDIFormMainPanel
     ''' </summary>
     Public ReadOnly Property RGMenuHelp() As Rectangle
         Get
-            Dim txtRender As Size = TextRenderer.MeasureText(MenuHelp, GetMenuFont(), Size, GetMenuFlags())
+            Dim txtRender As Size = MeasureMenuText(MenuHelp)
             Dim RGW As Integer = txtRender.Width + RGMenuSpacing
             Dim RGX As Integer = Width - RGMenuOffset - RGW
             Return New Rectangle(RGX, Height - RGMenuHeight, RGW, RGMenuHeight)
@@ -453,7 +453,7 @@ Public Class IMDIFormMainPanel
     End Property
     Public ReadOnly Property RGMenuView() As Rectangle
         Get
-            Dim txtRender As Size = TextRenderer.MeasureText(MenuView, GetMenuFont(), Size, GetMenuFlags())
+            Dim txtRender As Size = MeasureMenuText(MenuView)
             Dim RGW As Integer = txtRender.Width + RGMenuSpacing
             Dim RGX As Integer = Width - RGMenuOffset - RGW
             ' The right edge of this item is the left edge of Help. Continuing the example, a 70px
@@ -464,7 +464,7 @@ Public Class IMDIFormMainPanel
     End Property
     Public ReadOnly Property RGMenuTools() As Rectangle
         Get
-            Dim txtRender As Size = TextRenderer.MeasureText(MenuTools, GetMenuFont(), Size, GetMenuFlags())
+            Dim txtRender As Size = MeasureMenuText(MenuTools)
             Dim RGW As Integer = txtRender.Width + RGMenuSpacing
             ' Every item further right is measured again on each call, so RGMenuProgram measures
             ' all six captions. Paint and every mouse-down repeat this work.
@@ -475,7 +475,7 @@ Public Class IMDIFormMainPanel
     End Property
     Public ReadOnly Property RGMenuPanels() As Rectangle
         Get
-            Dim txtRender As Size = TextRenderer.MeasureText(MenuPanels, GetMenuFont(), Size, GetMenuFlags())
+            Dim txtRender As Size = MeasureMenuText(MenuPanels)
             Dim RGW As Integer = txtRender.Width + RGMenuSpacing
             Dim RGX As Integer = Width - RGMenuOffset - RGW - RGMenuHelp.Width - RGMenuView.Width
             Dim RGX2 As Integer = RGX - RGMenuTools.Width
@@ -484,7 +484,7 @@ Public Class IMDIFormMainPanel
     End Property
     Public ReadOnly Property RGMenuFavorites() As Rectangle
         Get
-            Dim txtRender As Size = TextRenderer.MeasureText(MenuFavorites, GetMenuFont(), Size, GetMenuFlags())
+            Dim txtRender As Size = MeasureMenuText(MenuFavorites)
             Dim RGW As Integer = txtRender.Width + RGMenuSpacing
             Dim RGX As Integer = Width - RGMenuOffset - RGW - RGMenuHelp.Width - RGMenuView.Width - RGMenuTools.Width
             Dim RGX2 As Integer = RGX - RGMenuPanels.Width
@@ -493,7 +493,7 @@ Public Class IMDIFormMainPanel
     End Property
     Public ReadOnly Property RGMenuProgram() As Rectangle
         Get
-            Dim txtRender As Size = TextRenderer.MeasureText(MenuProgram, GetMenuFont(), Size, GetMenuFlags())
+            Dim txtRender As Size = MeasureMenuText(MenuProgram)
             Dim RGW As Integer = txtRender.Width + RGMenuSpacing
             ' Left edge is the right margin minus this item's own width minus the widths of all
             ' five items to its right. Reordering the menu means changing this subtraction chain
@@ -564,7 +564,9 @@ Public Class IMDIFormMainPanel
         ''' into the panel.
         ''' </summary>
         Private Sub CaptionButton_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles MyBase.Layout
+            Dim oldImage As Image = BackgroundImage
             BackgroundImage = My.Resources.base_bg
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End Sub
 
         Private Sub CaptionButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
@@ -929,6 +931,11 @@ Public Class IMDIFormMainPanel
         ' RGMenuSpacing padding therefore ends up on the left, where the arrow of the item to its
         ' left is drawn.
         Return TextFormatFlags.VerticalCenter Or TextFormatFlags.Right Or TextFormatFlags.WordEllipsis
+    End Function
+    Private Function MeasureMenuText(ByVal text As String) As Size
+        Using fnt As Font = GetMenuFont()
+            Return TextRenderer.MeasureText(text, fnt, Size, GetMenuFlags())
+        End Using
     End Function
 
 #Region "   +   EVENT WRAPERS   +   "
