@@ -26,10 +26,13 @@ Public Class IMDIFormPanel : Inherits Panel : Implements IDockingArea
 
 #Region " Header Items "
 
+    Private _baseBg As Bitmap
+
     Private Sub Me_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout
         ' The background is reassigned on every layout pass, so any other BackgroundImage set on
         ' the panel is replaced by base_bg.
-        Dim b As Bitmap = My.Resources.base_bg
+        If _baseBg Is Nothing Then _baseBg = My.Resources.base_bg
+        Dim b As Bitmap = _baseBg
 
         Me.BackgroundImage = b
     End Sub
