@@ -145,6 +145,8 @@ Public Class IMDIMessageCenter
     Private Sub IMDIMessageCenter_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Disposed
         ' fix to properly dispose scheduler buton
         BtnScheduler.Dispose()
+        StyleControlEvents = Nothing
+        iFont.Dispose()
     End Sub
 
     Public Property Selected As ButtonSelectionStates
@@ -222,7 +224,9 @@ Public Class IMDIMessageCenter
         pe.Graphics.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
 
         ' Background indicator
-        pe.Graphics.DrawImageUnscaled(My.Resources.zpravy_pocet, RegionIndicatorPublic.Left - 1, RegionIndicatorPublic.Top)
+        Using bmp As Bitmap = My.Resources.zpravy_pocet
+            pe.Graphics.DrawImageUnscaled(bmp, RegionIndicatorPublic.Left - 1, RegionIndicatorPublic.Top)
+        End Using
 
         ' Draw number of messages
         Dim flags As TextFormatFlags = GetFlags()
@@ -247,7 +251,7 @@ Public Class IMDIMessageCenter
 
         ' Draw label
         flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.WordEllipsis
-        TextRenderer.DrawText(pe.Graphics, LabelPublic, GetFont, RegionIndicatorPrivateText, Color.White, flags)
+        TextRenderer.DrawText(pe.Graphics, LabelPublic, GetFont, RegionIndicatorPublicText, Color.White, flags)
     End Sub
     Private Sub PaintGroupPrivate(ByVal pe As PaintEventArgs)
         pe.Graphics.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
@@ -255,7 +259,9 @@ Public Class IMDIMessageCenter
         pe.Graphics.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
 
         ' Background indicator
-        pe.Graphics.DrawImageUnscaled(My.Resources.zpravy_pocet, RegionIndicatorPrivate.Left - 1, RegionIndicatorPrivate.Top)
+        Using bmp As Bitmap = My.Resources.zpravy_pocet
+            pe.Graphics.DrawImageUnscaled(bmp, RegionIndicatorPrivate.Left - 1, RegionIndicatorPrivate.Top)
+        End Using
         ' Draw number of messages
         Dim flags As TextFormatFlags = GetFlags()
         flags = TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.WordEllipsis
@@ -269,11 +275,13 @@ Public Class IMDIMessageCenter
 
         ' Draw label
         flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.WordEllipsis
-        TextRenderer.DrawText(pe.Graphics, LabelPrivate, GetFont, RegionIndicatorPublicText, Color.White, flags)
+        TextRenderer.DrawText(pe.Graphics, LabelPrivate, GetFont, RegionIndicatorPrivateText, Color.White, flags)
     End Sub
     Private Sub PaintGroupSystem(ByVal pe As PaintEventArgs)
         ' Background indicator
-        pe.Graphics.DrawImageUnscaled(My.Resources.zpravy_pocet, RegionIndicatorSystem.Left - 1, RegionIndicatorSystem.Top)
+        Using bmp As Bitmap = My.Resources.zpravy_pocet
+            pe.Graphics.DrawImageUnscaled(bmp, RegionIndicatorSystem.Left - 1, RegionIndicatorSystem.Top)
+        End Using
         ' Draw number of messages
         pe.Graphics.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
         pe.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.ClearTypeGridFit
@@ -293,7 +301,9 @@ Public Class IMDIMessageCenter
     End Sub
     Private Sub PaintGroupImportatnt(ByVal pe As PaintEventArgs)
         ' Background indicator
-        pe.Graphics.DrawImageUnscaled(My.Resources.zpravy_pocet, RegionIndicatorImportatnt.Left - 1, RegionIndicatorImportatnt.Top)
+        Using bmp As Bitmap = My.Resources.zpravy_pocet
+            pe.Graphics.DrawImageUnscaled(bmp, RegionIndicatorImportatnt.Left - 1, RegionIndicatorImportatnt.Top)
+        End Using
         ' Draw number of messages
         pe.Graphics.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
         pe.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.ClearTypeGridFit
@@ -317,9 +327,9 @@ Public Class IMDIMessageCenter
 
         Return flags
     End Function
+    Private ReadOnly iFont As New Font("Calibri", 9, FontStyle.Regular, GraphicsUnit.Point)
     Private Function GetFont() As Font
-        Dim myFont As New Font("Calibri", 9, FontStyle.Regular, GraphicsUnit.Point)
-        Return myFont
+        Return iFont
     End Function
 
     ''' <summary>
@@ -394,6 +404,10 @@ Public Class IMDIMessageCenter
         Public Property ImagePressed As Image
         Public Property Shortcut As Windows.Forms.Shortcut = Windows.Forms.Shortcut.None
 
+        Private Sub MessageCenterButton_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Disposed
+            StyleControlEvents = Nothing
+        End Sub
+
         Private Property IsPressed As Boolean = False
         Private Property IsHovered As Boolean = False
         Private Property iSelectionState As ButtonSelectionStates = ButtonSelectionStates._base
@@ -422,7 +436,7 @@ Public Class IMDIMessageCenter
         ' Layout handler
         Private Sub CaptionButton_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout
             ' Set background
-            Me.BackgroundImage = My.Resources.base_bg
+            If Me.BackgroundImage Is Nothing Then Me.BackgroundImage = My.Resources.base_bg
         End Sub
 
         ' Mouse
@@ -483,11 +497,15 @@ Public Class IMDIMessageCenter
             Select Case iSelectionState
                 Case ButtonSelectionStates.selected
                     Using bm As Bitmap = IMDIStyle.ImageMainButtonActiveStrip
-                        e.Graphics.DrawImageUnscaled(bm, 0, Me.Height - My.Resources.strip_selected.Height, Me.Width, My.Resources.strip_selected.Height)
+                        Using sel As Bitmap = My.Resources.strip_selected
+                            e.Graphics.DrawImageUnscaled(bm, 0, Me.Height - sel.Height, Me.Width, sel.Height)
+                        End Using
                     End Using
                     Exit Select
                 Case ButtonSelectionStates.selecting
-                    e.Graphics.DrawImageUnscaled(My.Resources.strip_selected_gray, 0, Me.Height - My.Resources.strip_selected_gray.Height, Me.Width, My.Resources.strip_selected_gray.Height)
+                    Using bm As Bitmap = My.Resources.strip_selected_gray
+                        e.Graphics.DrawImageUnscaled(bm, 0, Me.Height - bm.Height, Me.Width, bm.Height)
+                    End Using
             End Select
 
             e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
