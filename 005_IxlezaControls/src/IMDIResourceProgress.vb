@@ -112,6 +112,8 @@ Public Class IMDIResourceProgress
 
                 System.Threading.Thread.Sleep(500)
             End While
+            ' The loop ended on Stopped, not on an error.
+            e.Cancel = True
 
         Catch
         End Try
@@ -132,6 +134,11 @@ Public Class IMDIResourceProgress
 
 
     Private Sub BGWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGWorker.RunWorkerCompleted
+        ' Started may have been called while the previous loop was still finishing. A loop that
+        ' ended on an error is not restarted.
+        If iStarted AndAlso e.Cancelled AndAlso BGWorker.IsBusy = False Then
+            BGWorker.RunWorkerAsync()
+        End If
     End Sub
     ''' <summary>
     ''' Every layout pass forces the size to 125 x 32, overriding any size set by the designer or
