@@ -14,7 +14,7 @@ Public Class IMDISplitterHorizontal : Inherits UltraSplitter
         Me.DoubleBuffered = True
 
         Me.BorderStyle = Infragistics.Win.UIElementBorderStyle.Default
-        Appearance.ImageBackground = My.Resources.base_bg
+        If Appearance.ImageBackground Is Nothing Then Appearance.ImageBackground = My.Resources.base_bg
         Me.UseOsThemes = Infragistics.Win.DefaultableBoolean.False
         Me.UseAppStyling = False
 
