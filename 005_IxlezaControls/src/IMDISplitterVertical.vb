@@ -56,10 +56,10 @@ Public Class IMDISplitterVertical : Inherits UltraSplitter : Implements IDocking
     Private Sub IMDISplitterVertical_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
         Using bPic As Bitmap = My.Resources.tecky_svisle
-            ' Offsets come from the clip rectangle, not the control size. The grip is centred in
-            ' the whole splitter only on a full repaint, such as the one Resize requests.
-            Dim lX As Integer = (e.ClipRectangle.Width - bPic.Width) \ 2
-            Dim lY As Integer = (e.ClipRectangle.Height - bPic.Height) \ 2
+            ' Offsets come from the control size, so the grip stays centred in the whole
+            ' splitter on full and partial repaints alike.
+            Dim lX As Integer = (Me.ClientSize.Width - bPic.Width) \ 2
+            Dim lY As Integer = (Me.ClientSize.Height - bPic.Height) \ 2
             e.Graphics.DrawImageUnscaled(bPic, lX, lY)
         End Using
 
@@ -72,14 +72,14 @@ Public Class IMDISplitterVertical : Inherits UltraSplitter : Implements IDocking
                 Case CornerTypes.NoCorner
                 Case CornerTypes.InactiveTab
 
-                    Using hHdrBrush As New TextureBrush(My.Resources.gray_bg)
+                    Using bTexture As Bitmap = My.Resources.gray_bg, hHdrBrush As New TextureBrush(bTexture)
                         e.Graphics.FillRectangle(hHdrBrush, New Rectangle(0, 0, SubcontrolerLeftCorn.Width, SubcontrolerLeftCorn.Height))
                     End Using
                     e.Graphics.DrawImageUnscaled(SubcontrolerLeftCorn, 0, 0)
 
                 Case CornerTypes.MainMenuBG
 
-                    Using hHdrBrush As New TextureBrush(My.Resources.status_bg)
+                    Using bTexture As Bitmap = My.Resources.status_bg, hHdrBrush As New TextureBrush(bTexture)
                         e.Graphics.FillRectangle(hHdrBrush, New Rectangle(0, 0, SubcontrolerLeftCorn.Width, SubcontrolerLeftCorn.Height))
                     End Using
                     e.Graphics.DrawImageUnscaled(SubcontrolerLeftCorn, 0, 0)
