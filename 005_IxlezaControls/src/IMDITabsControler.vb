@@ -119,6 +119,7 @@ Public Class IMDITabsControler
 
 
     Private Sub IMDITabsControler_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        StyleControlEvents = Nothing
         TabContainer.Controls.Remove(ScrollBar)
         Me.Controls.Remove(TabContainer)
         ScrollBar.Dispose()
@@ -155,6 +156,7 @@ Public Class IMDITabsControler
                 ' joins the existing item.
                 If TIT.FormType = e.Tab.Form.GetType.ToString Then
                     TIT.AddForm(e.Tab.Form)
+                    Painting.ResumeDrawing(Me)
                     Exit Sub
                 Else
                     TIT.SetInactive()
@@ -169,6 +171,7 @@ Public Class IMDITabsControler
 
         AutoSizeRefresh()
         AutoScrollRefresh(False)
+        Painting.ResumeDrawing(Me)
     End Sub
 
     ' Udalost nastala pri vybrani nodu
@@ -191,25 +194,26 @@ Public Class IMDITabsControler
     Private Sub iMDIController_TabSelecting(sender As Object, e As Infragistics.Win.UltraWinTabbedMdi.CancelableMdiTabEventArgs) Handles iMDIController.TabSelecting
 
         ' Malo by ukazat spravu
-        If DirectCast(iMDIController.MdiParent.ActiveMdiChild, IForm).Exclusive = IForm.ExclusivityLevel._exclusivewithinform Then
+        If TypeOf iMDIController.MdiParent.ActiveMdiChild Is IForm AndAlso DirectCast(iMDIController.MdiParent.ActiveMdiChild, IForm).Exclusive = IForm.ExclusivityLevel._exclusivewithinform Then
             ' While the active child is exclusive within its form, switching tabs is refused. The
-            ' active MDI child must be an IForm for the cast above.
+            ' active MDI child is checked to be an IForm before the cast above.
             e.Cancel = True
 
         Else
 
 
-            ' This suspension is resumed in TabSelected.
+            ' This suspension is resumed in TabSelected, or here if the selection is cancelled.
             Painting.SuspendDrawing(Me)
 
             RaiseEvent TabSelecting(sender, e)
+            If e.Cancel Then Painting.ResumeDrawing(Me)
 
         End If
     End Sub
     Private Sub iMDIController_TabSelected(sender As Object, e As Infragistics.Win.UltraWinTabbedMdi.MdiTabEventArgs) Handles iMDIController.TabSelected
 
         ' Malo by ukazat spravu
-        If DirectCast(e.Tab.Form, IForm).Exclusive <> IForm.ExclusivityLevel._exclusivewithinform Then
+        If Not TypeOf e.Tab.Form Is IForm OrElse DirectCast(e.Tab.Form, IForm).Exclusive <> IForm.ExclusivityLevel._exclusivewithinform Then
 
             ' Exactly the item for the selected form's type becomes active and remembers that
             ' form. Every other item is set inactive.
@@ -228,6 +232,8 @@ Public Class IMDITabsControler
 
             Painting.ResumeDrawing(Me)
             RaiseEvent TabSelected(sender, e)
+        Else
+            Painting.ResumeDrawing(Me)
         End If
 
         ' Novy exkluzivny node
@@ -240,6 +246,10 @@ Public Class IMDITabsControler
     End Sub
 
     Private Sub iMDIController_TabClosing(sender As Object, e As Infragistics.Win.UltraWinTabbedMdi.CancelableMdiTabEventArgs) Handles iMDIController.TabClosing
+        ' Raised before the strip is updated for the closing form.
+        RaiseEvent TabClosing(sender, e)
+        If e.Cancel Then Exit Sub
+
         Painting.SuspendDrawing(Me)
         For Each TOnbj As Object In TabContainer.Controls
             If TypeOf TOnbj Is IMDITabsControlerItem Then
@@ -265,9 +275,6 @@ Public Class IMDITabsControler
         For Each TObj As Object In TabContainer.Controls
             If TypeOf TObj Is IMDITabsControlerItem Then CleanTabsCount += 1
         Next
-
-        ' Raised after the strip has already been updated for the closing form.
-        RaiseEvent TabClosing(sender, e)
 
         AutoSizeRefresh()
         AutoScrollRefresh(False)

@@ -210,6 +210,13 @@ Restart:
     End Sub
 
     ''' <summary>
+    ''' TabClosing reaches this strip before the group drops the form, so the height follows here.
+    ''' </summary>
+    Private Sub ControlerItem_FormRemoved(ByVal f As System.Windows.Forms.Form) Handles ControlerItem.FormRemoved
+        Me.SetLayout()
+    End Sub
+
+    ''' <summary>
     ''' Set layout and height by number of tabs
     ''' </summary>
     ''' <remarks></remarks>
