@@ -208,6 +208,7 @@ Public Class IMDITabsControlerItem
         ' IsClosing must be set before any Close call: AddForm then rejects new forms, and
         ' RemoveForm only drops them from the list.
         IsClosing = True
+        Dim PrevState As ItemState = State
         SetClosing()
         Text = "Closing forms..."
         PGClosing.Maximum = Forms.Count
@@ -217,8 +218,8 @@ Public Class IMDITabsControlerItem
         ' The bar runs 1 to the count taken before closing. With 3 forms it shows 1, 2 and 3, each
         ' set before that form is closed.
         Dim index As Integer = 1
-        ' The loop never removes anything itself: it ends only once closing each form takes it out
-        ' of Forms, as RemoveForm does. A form that stays open keeps Forms(0) unchanged.
+        ' The loop never removes anything itself: closing each form takes it out of Forms, as
+        ' RemoveForm does. A form that stays open ends the loop.
         While Forms.Count <> 0
             PGClosing.Value = index
             index += 1
@@ -226,10 +227,24 @@ Public Class IMDITabsControlerItem
             ' thread.
             Update()
             Application.DoEvents()
+            ' DoEvents may already have closed the remaining forms.
+            If Forms.Count = 0 Then Exit While
             ' RemoveForm skips unhooking while IsClosing is set, so the handler is removed here
             ' instead.
-            RemoveHandler Forms(0).TextChanged, AddressOf TextChanged
-            Forms(0).Close()
+            Dim f As Form = Forms(0)
+            RemoveHandler f.TextChanged, AddressOf TextChanged
+            f.Close()
+            ' A form that cancels its closing stays in the group, and the tab returns to its
+            ' previous state.
+            If Forms.Contains(f) Then
+                AddHandler f.TextChanged, AddressOf TextChanged
+                IsClosing = False
+                PGClosing.Visible = False
+                ActiveForm = f
+                State = PrevState
+                RefreshText()
+                Exit While
+            End If
         End While
 
     End Sub
@@ -380,7 +395,9 @@ Public Class IMDITabsControlerItem
             End Using
             ' A tab that is not last gets a split line on its bottom row to separate it from the
             ' next tab.
-            pe.Graphics.DrawLine(New Pen(IMDITab.TabColorSplitLine), 0, Height - 1, Width, Height - 1)
+            Using p As New Pen(IMDITab.TabColorSplitLine)
+                pe.Graphics.DrawLine(p, 0, Height - 1, Width, Height - 1)
+            End Using
         ElseIf Not IsFirst And IsLast Then
             Using b As New SolidBrush(IMDITab.TabColorBase)
                 pe.Graphics.FillRectangle(b, New Rectangle(New Point(0, 0), New Size(Width, 3)))
@@ -395,7 +412,9 @@ Public Class IMDITabsControlerItem
                 pe.Graphics.FillRectangle(b, New Rectangle(New Point(10, 0), New Size(Width, Height)))
                 pe.Graphics.FillRectangle(b, New Rectangle(New Point(0, Height - 3), New Size(Width, 3)))
             End Using
-            pe.Graphics.DrawLine(New Pen(IMDITab.TabColorSplitLine), 0, Height - 1, Width, Height - 1)
+            Using p As New Pen(IMDITab.TabColorSplitLine)
+                pe.Graphics.DrawLine(p, 0, Height - 1, Width, Height - 1)
+            End Using
         End If
 
 
@@ -421,7 +440,9 @@ Public Class IMDITabsControlerItem
                 pe.Graphics.FillRectangle(b, New Rectangle(New Point(10, 0), New Size(Width, Height)))
                 pe.Graphics.FillRectangle(b, New Rectangle(New Point(0, Height - 3), New Size(Width, 3)))
             End Using
-            pe.Graphics.DrawLine(New Pen(IMDITab.TabColorSplitLine), 0, Height - 1, Width, Height - 1)
+            Using p As New Pen(IMDITab.TabColorSplitLine)
+                pe.Graphics.DrawLine(p, 0, Height - 1, Width, Height - 1)
+            End Using
         ElseIf Not IsFirst And IsLast Then
             Using b As New SolidBrush(IMDITab.TabColorHover)
                 pe.Graphics.FillRectangle(b, New Rectangle(New Point(0, 0), New Size(Width, 3)))
@@ -436,7 +457,9 @@ Public Class IMDITabsControlerItem
                 pe.Graphics.FillRectangle(b, New Rectangle(New Point(10, 0), New Size(Width, Height)))
                 pe.Graphics.FillRectangle(b, New Rectangle(New Point(0, Height - 3), New Size(Width, 3)))
             End Using
-            pe.Graphics.DrawLine(New Pen(IMDITab.TabColorSplitLine), 0, Height - 1, Width, Height - 1)
+            Using p As New Pen(IMDITab.TabColorSplitLine)
+                pe.Graphics.DrawLine(p, 0, Height - 1, Width, Height - 1)
+            End Using
         End If
         PaintText(pe, Color.Black)
         PaintGroup(pe, Color.White)
