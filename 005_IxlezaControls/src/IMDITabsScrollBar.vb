@@ -166,6 +166,8 @@ Public Class IMDITabsScrollBar : Inherits Panel
             ' Inverse of the drag mapping. A value of 45 at 0.5 per pixel puts the thumb top
             ' at 90 px, and the result is clamped to the track.
             Dim TopPositionFromValue As Integer = value / ValuePerPixel
+            ' A step smaller than one pixel still moves the thumb by one pixel.
+            If TopPositionFromValue = Thumb.Top AndAlso value <> LastEventValue Then TopPositionFromValue += Math.Sign(value - LastEventValue)
 
             If TopPositionFromValue <= 0 Then
                 Thumb.Top = 0
@@ -185,8 +187,9 @@ Public Class IMDITabsScrollBar : Inherits Panel
 #Region "Paint/Resize Handlers"
 
     Private Sub IMDITabsSrollBar_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyClass.Paint
-        Dim BorderPen As New Pen(Color.FromArgb(120, 120, 120))
-        e.Graphics.DrawRectangle(BorderPen, New Rectangle(0, 0, Me.Width - 1, Me.Height - 1))
+        Using BorderPen As New Pen(Color.FromArgb(120, 120, 120))
+            e.Graphics.DrawRectangle(BorderPen, New Rectangle(0, 0, Me.Width - 1, Me.Height - 1))
+        End Using
     End Sub
 
     ''' <summary>
@@ -195,6 +198,11 @@ Public Class IMDITabsScrollBar : Inherits Panel
     ''' </summary>
     Private Sub IMDITabsSrollBar_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyClass.Resize
         Me.RefreshThumbSize()
+        If Track.Height > Thumb.Height AndAlso Maximum > LargeChange Then
+            Me.Value = LastEventValue
+        Else
+            Thumb.Top = 0
+        End If
         Me.Invalidate(True)
     End Sub
 
