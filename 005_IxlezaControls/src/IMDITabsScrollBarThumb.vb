@@ -13,12 +13,15 @@ Public Class IMDITabsScrollBarThumb : Inherits Panel
         e.Graphics.DrawImage(My.Resources.scroller_drag_bottom, 0, Me.Height - 2)
 
         Dim TxBrush As Drawing.TextureBrush
-        TxBrush = New TextureBrush(My.Resources.scroller_drag1px_bg)
+        Dim TxImage As Image = My.Resources.scroller_drag1px_bg
+        TxBrush = New TextureBrush(TxImage)
         e.Graphics.FillRectangle(TxBrush, 0, 2, Me.Width, Me.Height - 4)
+        TxBrush.Dispose()
+        TxImage.Dispose()
 
-        ' The grip is centered on the clip rectangle height, which is the thumb height only on
-        ' a full repaint.
-        Dim iTop As Integer = (e.ClipRectangle.Height - My.Resources.scroller_drag.Height) / 2
+        ' The grip is centered on the thumb height, whatever part of the thumb is being
+        ' repainted.
+        Dim iTop As Integer = (Me.Height - My.Resources.scroller_drag.Height) / 2
         e.Graphics.DrawImage(My.Resources.scroller_drag, 0, iTop)
     End Sub
 
