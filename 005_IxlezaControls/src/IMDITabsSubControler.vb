@@ -206,6 +206,7 @@ Restart:
             Throw ex
         Finally
             Me.SetLayout()
+            Painting.ResumeDrawing(Me)
         End Try
     End Sub
 
