@@ -160,40 +160,60 @@ Public Class IMDITabsSubControlerItem
     Private Sub PaintActive(ByVal pe As System.Windows.Forms.PaintEventArgs)
         ' Caps are 3 px wide and 33 px tall, with the texture between them. With width 150 and
         ' right padding 5, the right cap starts at x 142 and the fill covers x 3–141.
-        Dim tb As New TextureBrush(My.Resources.S_zalozka_gray_background)
-        pe.Graphics.DrawImage(My.Resources.S_zalozka_gray_left, 0, 0, 3, 33)
-        pe.Graphics.DrawImage(My.Resources.S_zalozka_gray_right, Me.Width - 3 - Me.Padding.Right, 0, 3, 33)
+        Dim bg As Image = My.Resources.S_zalozka_gray_background
+        Dim capLeft As Image = My.Resources.S_zalozka_gray_left
+        Dim capRight As Image = My.Resources.S_zalozka_gray_right
+        Dim tb As New TextureBrush(bg)
+        pe.Graphics.DrawImage(capLeft, 0, 0, 3, 33)
+        pe.Graphics.DrawImage(capRight, Me.Width - 3 - Me.Padding.Right, 0, 3, 33)
         pe.Graphics.FillRectangle(tb, New Rectangle(New Point(3, 0), New Size(Me.Width - 6 - Me.Padding.Right, Me.Height)))
         PaintText(pe, Color.Black)
         PaintCloseButton(pe, True)
         tb.Dispose()
+        bg.Dispose()
+        capLeft.Dispose()
+        capRight.Dispose()
     End Sub
     Private Sub PaintInactive(ByVal pe As System.Windows.Forms.PaintEventArgs)
-        Dim tb As New TextureBrush(My.Resources.S_zalozka_background)
-        pe.Graphics.DrawImage(My.Resources.S_zalozka_left, 0, 0, 3, 33)
-        pe.Graphics.DrawImage(My.Resources.S_zalozka_right, Me.Width - 3 - Me.Padding.Right, 0, 3, 33)
+        Dim bg As Image = My.Resources.S_zalozka_background
+        Dim capLeft As Image = My.Resources.S_zalozka_left
+        Dim capRight As Image = My.Resources.S_zalozka_right
+        Dim tb As New TextureBrush(bg)
+        pe.Graphics.DrawImage(capLeft, 0, 0, 3, 33)
+        pe.Graphics.DrawImage(capRight, Me.Width - 3 - Me.Padding.Right, 0, 3, 33)
         pe.Graphics.FillRectangle(tb, New Rectangle(New Point(3, 0), New Size(Me.Width - 6 - Me.Padding.Right, Me.Height)))
         Dim border As New Pen(Color.FromArgb(150, 40, 20), 1)
         PaintText(pe, Color.White)
         PaintCloseButton(pe, False)
         border.Dispose()
         tb.Dispose()
+        bg.Dispose()
+        capLeft.Dispose()
+        capRight.Dispose()
     End Sub
     Private Sub PaintHover(ByVal pe As System.Windows.Forms.PaintEventArgs)
-        Dim tb As New TextureBrush(My.Resources.S_zalozka_hover_background)
-        pe.Graphics.DrawImage(My.Resources.S_zalozka_hover_left, 0, 0, 3, 33)
-        pe.Graphics.DrawImage(My.Resources.S_zalozka_hover_right, Me.Width - 3 - Me.Padding.Right, 0, 3, 33)
+        Dim bg As Image = My.Resources.S_zalozka_hover_background
+        Dim capLeft As Image = My.Resources.S_zalozka_hover_left
+        Dim capRight As Image = My.Resources.S_zalozka_hover_right
+        Dim tb As New TextureBrush(bg)
+        pe.Graphics.DrawImage(capLeft, 0, 0, 3, 33)
+        pe.Graphics.DrawImage(capRight, Me.Width - 3 - Me.Padding.Right, 0, 3, 33)
         pe.Graphics.FillRectangle(tb, New Rectangle(New Point(3, 0), New Size(Me.Width - 6 - Me.Padding.Right, Me.Height)))
         PaintText(pe, Color.White)
-        PaintCloseButton(pe, False)
+        PaintCloseButton(pe, IsHoveredClose)
         tb.Dispose()
+        bg.Dispose()
+        capLeft.Dispose()
+        capRight.Dispose()
     End Sub
     Private Sub PaintText(ByVal pe As System.Windows.Forms.PaintEventArgs, ByVal Color As System.Drawing.Color)
         pe.Graphics.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality
         pe.Graphics.TextRenderingHint = TextRenderingHint.ClearTypeGridFit
         pe.Graphics.CompositingQuality = CompositingQuality.HighQuality
         Dim f As Drawing.Rectangle = RegionBase
-        TextRenderer.DrawText(pe.Graphics, Form.Text, GetFont, New Drawing.Rectangle(f.X + 10, Me.RegionBase.Y, Me.RegionBase.Width, Me.RegionBase.Height), Color, GetFlags)
+        Dim fnt As Drawing.Font = GetFont()
+        TextRenderer.DrawText(pe.Graphics, Form.Text, fnt, New Drawing.Rectangle(f.X + 10, Me.RegionBase.Y, Me.RegionBase.Width, Me.RegionBase.Height), Color, GetFlags)
+        fnt.Dispose()
     End Sub
     Private Sub PaintCloseButton(ByVal pe As System.Windows.Forms.PaintEventArgs, ByVal Active As Boolean)
         Dim Image As Image = Nothing
