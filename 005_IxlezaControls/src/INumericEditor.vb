@@ -78,7 +78,7 @@ Public Class INumericEditor
 
     Private Sub ILabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If EnableTranslationMode = TSaver.TranslatorMode._TranslateOnDemand Then
-            If AutoTranslate Then
+            If AutoTranslate And Not DynamicValue Then
                 If e.Button = Windows.Forms.MouseButtons.Left And Control.ModifierKeys = Keys.Control Then
                     Dim ota As New frmTranslator(Me, "nulltext", OriginValue)
                     If ota.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -185,7 +185,7 @@ Public Class INumericEditor
 
         End Get
         Set(value As Object)
-            If AutoRound Then
+            If AutoRound AndAlso value IsNot Nothing AndAlso Not IsDBNull(value) Then
                 ' Math.Round rounds halves to even by default. With two digits, 2.345D becomes
                 ' 2.34 and 2.355D becomes 2.36.
                 MyBase.Value = Math.Round(value, CurrencyDigits)
