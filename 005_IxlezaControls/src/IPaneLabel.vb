@@ -250,19 +250,25 @@ Public Class IPaneLabel : Inherits System.Windows.Forms.Control : Implements ITr
         'Draw header value
         Dim RVal As New Rectangle(12, 10, 43, 43)
         ' The value font grows from 10 pt toward 18 pt to fill a width of 38 pixels; see GetFont.
-        TextRenderer.DrawText(e.Graphics, HeaderValue, GetFont(HeaderValue, 38, 10, 18), RVal, Drawing.Color.White, GetFlags())
+        Using ValueFont As Font = GetFont(HeaderValue, 38, 10, 18)
+            TextRenderer.DrawText(e.Graphics, HeaderValue, ValueFont, RVal, Drawing.Color.White, GetFlags())
+        End Using
 
         'Draw header text
         Dim RT As New Rectangle(60, 10, Me.Width - 50, 22)
         Dim Flag1 As TextFormatFlags = TextFormatFlags.VerticalCenter Or TextFormatFlags.WordEllipsis
         ' The title row is 22 pixels high at y 10, and the description row below it starts at y 32
         ' (10 + 22).
-        TextRenderer.DrawText(e.Graphics, HeaderText, GetFont(13), RT, Drawing.Color.White, Flag1)
+        Using TextFont As Font = GetFont(13)
+            TextRenderer.DrawText(e.Graphics, HeaderText, TextFont, RT, Drawing.Color.White, Flag1)
+        End Using
 
         'Draw header description
         Dim RD As New Rectangle(62, RT.Top + RT.Height, Me.Width - 50, 18)
         Dim Flag2 As TextFormatFlags = TextFormatFlags.VerticalCenter Or TextFormatFlags.WordEllipsis
-        TextRenderer.DrawText(e.Graphics, HeaderDescription, GetFont(9), RD, Drawing.Color.White, Flag2)
+        Using DescriptionFont As Font = GetFont(9)
+            TextRenderer.DrawText(e.Graphics, HeaderDescription, DescriptionFont, RD, Drawing.Color.White, Flag2)
+        End Using
 
     End Sub
 
@@ -298,6 +304,7 @@ Public Class IPaneLabel : Inherits System.Windows.Forms.Control : Implements ITr
             While TextRenderer.MeasureText(Text, SimpleFont).Width <= TextWidth And FontSize <= MaxSize
 
                 FontSize += 1
+                SimpleFont.Dispose()
                 SimpleFont = New Font(FontName, FontSize, FontStyle, GraphicsUnit.Point)
 
             End While
