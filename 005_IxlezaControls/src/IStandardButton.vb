@@ -74,7 +74,7 @@ Public Class IStandardButton
 
         If TSaver.EnableTranslationMode = TSaver.TranslatorMode._TranslateOnDemand Then
             ' on demand translation
-            If AutoTranslate Then
+            If AutoTranslate And Not DynamicValue Then
                 ' Ctrl must be the only modifier; Ctrl+Shift does not open the editor.
                 If e.Button = MouseButtons.Left And ModifierKeys = Keys.Control Then
                     ' The editor receives the original caption, not the currently translated text.
@@ -171,7 +171,7 @@ Public Class IStandardCheckBox
 
         If TSaver.EnableTranslationMode = TSaver.TranslatorMode._TranslateOnDemand Then
             ' on demand translation
-            If AutoTranslate Then
+            If AutoTranslate And Not DynamicValue Then
                 If e.Button = MouseButtons.Left And ModifierKeys = Keys.Control Then
                     Dim tForm As New frmTranslator(Me, "text", OriginValue)
                     If tForm.ShowDialog = DialogResult.OK Then
