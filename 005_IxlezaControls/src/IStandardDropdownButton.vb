@@ -125,7 +125,7 @@ Public Class IStandardDropdownButton
         Dim DF As frmTranslator
 
         If TSaver.EnableTranslationMode <> TSaver.TranslatorMode._TranslateOnDemand Then Exit Sub
-        If AutoTranslate Then
+        If AutoTranslate And Not DynamicValue Then
             ' ModifierKeys is compared for equality, so only Ctrl alone counts. Ctrl+Shift or
             ' Ctrl+Alt clicks are ignored.
             If e.Button = MouseButtons.Left And ModifierKeys = Keys.Control Then
