@@ -126,7 +126,7 @@ Public Class IStandardOption
         Dim DF As frmTranslator
 
         If TSaver.EnableTranslationMode <> TSaver.TranslatorMode._TranslateOnDemand Then Exit Sub
-        If AutoTranslate Then
+        If AutoTranslate And Not DynamicValue Then
             ' ModifierKeys is compared for equality, so only Ctrl alone counts. Ctrl+Shift or
             ' Ctrl+Alt clicks are ignored.
             If e.Button = MouseButtons.Left And ModifierKeys = Keys.Control Then
