@@ -462,14 +462,16 @@ Public Class ITab
                                 Dim rect As New RectangleF(tabLoc, New SizeF(26, TabItem.Rect.Height + 2))
                                 ' The count is drawn in decimal, centred in the box, with no
                                 ' trimming.
-                                drawParams.Graphics.DrawString(CStr(indicate), GetFont(), New SolidBrush(Color.Black), rect, strDrawFormat)
+                                Using badgeFont As Font = GetFont(), badgeBrush As New SolidBrush(Color.Black)
+                                    drawParams.Graphics.DrawString(CStr(indicate), badgeFont, badgeBrush, rect, strDrawFormat)
+                                End Using
                             End Using
                         End If
                     End If
                 End If
             Catch ex As Exception
             End Try
-            Return True
+            Return False
         End Function
 
         Private Function GetFlags() As TextFormatFlags
