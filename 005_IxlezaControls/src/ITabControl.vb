@@ -97,8 +97,10 @@ Public Class ITabControl
                         Dim tag As String = ""
                         If _tab.Key.Length = 0 Then
                             tag = "Tab_index" & _tab.Index
-                            ' Requires Translate to have recorded this tag first. The
-                            ' SortedList indexer throws for a missing key.
+                            ' Records the current caption when Translate has not seen this tag yet.
+                            If Not OriginValues.ContainsKey(tag) Then
+                                OriginValues.Add(tag, _tab.Text)
+                            End If
                             Dim ota As New frmTranslator(Me, tag, OriginValues(tag))
                             If ota.ShowDialog() = Windows.Forms.DialogResult.OK Then
                                 _tab.Text = TSaver.LoadObjectOnDemand(Me, tag, OriginValues(tag), TSaver.ActiveLanguage, True)
@@ -108,6 +110,9 @@ Public Class ITabControl
                             ota.Dispose()
                         Else
                             tag = "Tab_" & _tab.Key
+                            If Not OriginValues.ContainsKey(tag) Then
+                                OriginValues.Add(tag, _tab.Text)
+                            End If
                             Dim ota As New frmTranslator(Me, tag, OriginValues(tag))
                             If ota.ShowDialog() = Windows.Forms.DialogResult.OK Then
                                 _tab.Text = TSaver.LoadObjectOnDemand(Me, tag, OriginValues(tag), TSaver.ActiveLanguage, True)
