@@ -82,7 +82,7 @@ Public Class ITextEditor
 
     Private Sub ILabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If TSaver.EnableTranslationMode = TSaver.TranslatorMode._TranslateOnDemand Then
-            If AutoTranslate Then
+            If AutoTranslate And Not DynamicValue Then
                 ' Ctrl+left click opens the translator for the placeholder, keyed by the source
                 ' text.
                 If e.Button = Windows.Forms.MouseButtons.Left And Control.ModifierKeys = Keys.Control Then
