@@ -25,6 +25,10 @@ Public Class IToolbar : Inherits UltraToolbarsManager : Implements ITranslatable
 	''' caption.
 	''' </summary>
 	Dim TransTools As New SortedList(Of String, String)
+	''' <summary>
+	''' Original menu descriptions by tool key, used as the fallback in the same way.
+	''' </summary>
+	Dim TransDescriptions As New SortedList(Of String, String)
 	Dim TransToolsLoaded As Boolean = False
 	''' <summary>
 	''' Keys whose captions are set at runtime; they are excluded from translation and from the
@@ -67,6 +71,7 @@ Public Class IToolbar : Inherits UltraToolbarsManager : Implements ITranslatable
 				Dim Tool As Infragistics.Win.UltraWinToolbars.ToolBase
 				For Each Tool In Me.Tools
 					If Not TransTools.ContainsKey(Tool.Key.ToString) Then TransTools.Add(Tool.Key.ToString, Tool.SharedProps.Caption)
+					If Not TransDescriptions.ContainsKey(Tool.Key.ToString) Then TransDescriptions.Add(Tool.Key.ToString, Tool.SharedProps.DescriptionOnMenu)
 				Next
 			End If
 
@@ -87,7 +92,7 @@ Public Class IToolbar : Inherits UltraToolbarsManager : Implements ITranslatable
 									' "IXLEZA_TOOLBAR_Tool_Save", and its menu description
 									' becomes "IXLEZA_TOOLBAR_MD_Tool_Save".
 									ToolX.SharedProps.Caption = TSaver.LoadObject(di, iTranslationID & "_Tool_" & ToolX.Key, TransTools(ToolX.Key.ToString))
-									ToolX.SharedProps.DescriptionOnMenu = TSaver.LoadObject(di, iTranslationID & "_MD_Tool_" & ToolX.Key, ToolX.SharedProps.DescriptionOnMenu)
+									ToolX.SharedProps.DescriptionOnMenu = TSaver.LoadObject(di, iTranslationID & "_MD_Tool_" & ToolX.Key, TransDescriptions(ToolX.Key.ToString))
 								End If
 
 							Next
@@ -98,7 +103,7 @@ Public Class IToolbar : Inherits UltraToolbarsManager : Implements ITranslatable
 
 								If TransTools.ContainsKey(ToolX.Key.ToString) And Not DynamicKeys.Contains(ToolX.Key.ToString) Then
 									TSaver.SaveObject(di, iTranslationID & "_Tool_" & ToolX.Key, TransTools(ToolX.Key.ToString))
-									TSaver.SaveObject(di, iTranslationID & "_MD_Tool_" & ToolX.Key, ToolX.SharedProps.DescriptionOnMenu)
+									TSaver.SaveObject(di, iTranslationID & "_MD_Tool_" & ToolX.Key, TransDescriptions(ToolX.Key.ToString))
 								End If
 
 							Next
@@ -165,11 +170,13 @@ Public Class IToolbar : Inherits UltraToolbarsManager : Implements ITranslatable
 			If Control.ModifierKeys = Keys.Control Then
 				If Not DynamicKeys.Contains(e.Tool.Key) Then
 
-					Dim WF As New frmTranslator(Me.di, iTranslationID & "_Tool_" & e.Tool.Key, e.Tool.SharedProps.Caption)
+					Using WF As New frmTranslator(Me.di, iTranslationID & "_Tool_" & e.Tool.Key, e.Tool.SharedProps.Caption)
 
-					If WF.ShowDialog() = Windows.Forms.DialogResult.OK Then
-						e.Tool.SharedProps.Caption = TSaver.LoadObjectOnDemand(di, iTranslationID & "_Tool_" & e.Tool.Key, e.Tool.SharedProps.Caption, TSaver.ActiveLanguage, True)
-					End If
+						If WF.ShowDialog() = Windows.Forms.DialogResult.OK Then
+							e.Tool.SharedProps.Caption = TSaver.LoadObjectOnDemand(di, iTranslationID & "_Tool_" & e.Tool.Key, e.Tool.SharedProps.Caption, TSaver.ActiveLanguage, True)
+						End If
+
+					End Using
 
 				Else
 					MsgBox("Cant translate dynamic control.", MsgBoxStyle.Information)
@@ -185,17 +192,17 @@ Public Class IToolbar : Inherits UltraToolbarsManager : Implements ITranslatable
 		If TSaver.EnableTranslationMode = TSaver.TranslatorMode._TranslateOnDemand Then
 			If Control.ModifierKeys = Keys.Control Then
 				If Not DynamicKeys.Contains(e.Tool.Key) Then
-					If Not DynamicKeys.Contains(e.Tool.Key) Then
 
-						Dim WF As New frmTranslator(Me.di, iTranslationID & "_Tool_" & e.Tool.Key, e.Tool.SharedProps.Caption)
+					Using WF As New frmTranslator(Me.di, iTranslationID & "_Tool_" & e.Tool.Key, e.Tool.SharedProps.Caption)
 
 						If WF.ShowDialog() = Windows.Forms.DialogResult.OK Then
 							e.Tool.SharedProps.Caption = TSaver.LoadObjectOnDemand(di, iTranslationID & "_Tool_" & e.Tool.Key, e.Tool.SharedProps.Caption, TSaver.ActiveLanguage, True)
 						End If
 
-					Else
-						MsgBox("Cant translate dynamic control.", MsgBoxStyle.Information)
-					End If
+					End Using
+
+				Else
+					MsgBox("Cant translate dynamic control.", MsgBoxStyle.Information)
 				End If
 			End If
 		End If
