@@ -387,7 +387,7 @@ Public Class NForm
                 ' Alt is excluded so that Ctrl+Alt+S, which AltGr produces on some keyboard
                 ' layouts, does not trigger a save. Shift is not checked, so Ctrl+Shift+S also
                 ' confirms.
-                If e.Control And Not e.Alt Then
+                If (e.Control And Not e.Alt) AndAlso iAcceptButtonVisible AndAlso btnAccept.Enabled Then
                     Me.DialogResult = Windows.Forms.DialogResult.OK
                     Me.Close()
                 End If
