@@ -75,6 +75,7 @@ Public Class NPrintForm
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        RaiseEvent OnCancelClick()
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
@@ -129,7 +130,7 @@ Public Class NPrintForm
                 End Select
 
 
-            Case Keys.Escape : Me.DialogResult = System.Windows.Forms.DialogResult.Cancel : Me.Close()
+            Case Keys.Escape : RaiseEvent OnCancelClick() : Me.DialogResult = System.Windows.Forms.DialogResult.Cancel : Me.Close()
             Case Keys.N : If e.Shift Then RaiseEvent OnPreviewClick()
 
         End Select
