@@ -449,7 +449,7 @@ Public Class TSaver
                 xmlnode.Attributes("LastModify").Value = Now
             Else
                 ' Only if the baseline is modified
-                If ActiveLanguage = BasicLanguage AndAlso xmlnode.Attributes(Lang.ToString) IsNot Nothing AndAlso xmlnode.Attributes(BasicLanguage.ToString).Value <> Label Then xmlnode.Attributes("LastModify").Value = Now
+                If Lang = BasicLanguage AndAlso xmlnode.Attributes(BasicLanguage.ToString) IsNot Nothing AndAlso xmlnode.Attributes(BasicLanguage.ToString).Value <> Label Then xmlnode.Attributes("LastModify").Value = Now
             End If
 
             If xmlnode.Attributes(Lang.ToString) Is Nothing Then
@@ -589,11 +589,11 @@ Public Class TSaver
         Return IIf(Not OnEmptyReturnOrigin, "", DefaultText)
     End Function
     Private Shared Function CorrectKey(k As String) As String
-        ' Removes every character outside digits, letters, underscore, dot and comma, so the key
+        ' Removes every character outside digits, letters, underscore and dot, so the key
         ' can serve as an XML element name and as the XPath in SelectSingleNode. Example: "frm
         ' Main.lbl-1.Text" becomes "frmMain.lbl1.Text". A key that still starts with a digit makes
         ' CreateElement throw.
-        Return String.Join(Nothing, System.Text.RegularExpressions.Regex.Split(k, "[^\d,0-9,A-Z,a-z,_,.]"))
+        Return String.Join(Nothing, System.Text.RegularExpressions.Regex.Split(k, "[^\d0-9A-Za-z_.]"))
     End Function
     ''' <summary>Preklad vlastnosti PropertyName ovladaciho prvku s vychozi hodnotou typu T (text).</summary>
     Public Shared Function LoadObject(Of T)(ByRef Control As Control, PropertyName As String, DefaultText As T) As T
