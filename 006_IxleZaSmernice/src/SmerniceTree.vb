@@ -22,7 +22,7 @@ Public Class SmerniceTree
     Public Property SelectedFolder() As Integer
         Get
             If UltraTree1.SelectedNodes.Count > 0 Then
-                Return UltraTree1.SelectedNodes(0).Key
+                Return CInt(Val(SelectedFolderNode().Key))
             End If
             Return -1
         End Get
@@ -81,7 +81,7 @@ Public Class SmerniceTree
         cmdData.Connection = Core.NETCore.Database.Connection
         Try
             'Zjistí zda už má nody načtené, když ano končí
-            If ParentNode.Nodes.Count > 0 Then Exit Sub
+            If HasFolderNodes(ParentNode) Then Exit Sub
             ' Načítání uzlu z databáze
             cmdData.CommandText = "SELECT ID, ID_Parent ,Nazev FROM SMERNICE_Struktura WHERE isnull(Deleted,0)=0 AND ID_Parent=" & ParentNode.Key & "  ORDER BY Nazev "
 
@@ -100,6 +100,12 @@ Public Class SmerniceTree
         End Try
 
     End Sub
+    Private Function HasFolderNodes(ByVal ParentNode As UltraTreeNode) As Boolean
+        For Each n As UltraTreeNode In ParentNode.Nodes
+            If InStr(n.Key, "_F") = 0 Then Return True
+        Next
+        Return False
+    End Function
     Private Sub LoadFiles(ByVal ParentNode As Infragistics.Win.UltraWinTree.UltraTreeNode)
         Dim cmdData As New SqlCommand
         Dim tr As SqlDataReader = Nothing
@@ -255,17 +261,22 @@ Public Class SmerniceTree
         End Select
     End Sub
 
+    Private Function SelectedFolderNode() As UltraTreeNode
+        Dim z As UltraTreeNode = UltraTree1.SelectedNodes(0)
+        If InStr(z.Key, "_F") <> 0 Then Return z.Parent
+        Return z
+    End Function
     Public Sub AddFile()
         If UltraTree1.SelectedNodes.Count > 0 Then
             Dim IDSmernice As Integer = NETCore.Database.NewID("SMERNICE")
             ' The row for the new ID is updated here, not inserted.
-            Dim cmd As SqlCommand = New SqlCommand("UPDATE SMERNICE SET ID_Folder=" & UltraTree1.SelectedNodes(0).Key & " , Nazev='Nová směrnice' WHERE ID=" & IDSmernice, NETCore.Database.Connection)
+            Dim cmd As SqlCommand = New SqlCommand("UPDATE SMERNICE SET ID_Folder=" & SelectedFolderNode().Key & " , Nazev='Nová směrnice' WHERE ID=" & IDSmernice, NETCore.Database.Connection)
             cmd.ExecuteNonQuery()
             NETCore.Database.Close(cmd)
-            Dim uz As Infragistics.Win.UltraWinTree.UltraTreeNode = UltraTree1.SelectedNodes(0).Nodes.Add(CStr(IDSmernice) & "_F", "Nová směrnice")
+            Dim uz As Infragistics.Win.UltraWinTree.UltraTreeNode = SelectedFolderNode().Nodes.Add(CStr(IDSmernice) & "_F", "Nová směrnice")
             uz.LeftImages.Add(My.Resources.Resources.File_16)
 
-            Dim AddSmernice As New AddSmernice(IDSmernice, Val(UltraTree1.SelectedNodes(0).Key))
+            Dim AddSmernice As New AddSmernice(IDSmernice, Val(SelectedFolderNode().Key))
             If AddSmernice.ShowDialog = Windows.Forms.DialogResult.OK Then
                 uz.Selected = True
                 uz.Text = AddSmernice.TxtNazev.Text
@@ -278,10 +289,10 @@ Public Class SmerniceTree
     Public Sub AddFolder()
         If UltraTree1.SelectedNodes.Count > 0 Then
             Dim IDsmernice As Integer = NETCore.Database.NewID("SMERNICE_Struktura")
-            Dim cmd As SqlCommand = New SqlCommand("UPDATE SMERNICE_Struktura SET ID_Parent=" & UltraTree1.SelectedNodes(0).Key & " , Nazev='Nová složka' WHERE ID=" & IDsmernice, Core.NETCore.Database.Connection)
+            Dim cmd As SqlCommand = New SqlCommand("UPDATE SMERNICE_Struktura SET ID_Parent=" & SelectedFolderNode().Key & " , Nazev='Nová složka' WHERE ID=" & IDsmernice, Core.NETCore.Database.Connection)
             cmd.ExecuteNonQuery()
             NETCore.Database.Close(cmd)
-            Dim uz As Infragistics.Win.UltraWinTree.UltraTreeNode = UltraTree1.SelectedNodes(0).Nodes.Add(CStr(IDsmernice), "Nová složka")
+            Dim uz As Infragistics.Win.UltraWinTree.UltraTreeNode = SelectedFolderNode().Nodes.Add(CStr(IDsmernice), "Nová složka")
             uz.LeftImages.Add(My.Resources.Resources.Folder_open_16)
             uz.Selected = True
             ' Starts label editing at once; the name the user types is saved by AfterLabelEdit.
@@ -300,7 +311,7 @@ Public Class SmerniceTree
 
                 End If
             Else
-                If NETCore.Users.AccessRightManager.OveritOpravneni(253) Then
+                If UltraTree1.SelectedNodes(0).Key <> CStr(-1) AndAlso NETCore.Users.AccessRightManager.OveritOpravneni(253) Then
                     DeleteFolder(UltraTree1.SelectedNodes(0).Key)
                 Else
                     Exit Sub
