@@ -85,6 +85,8 @@ Public Class SmerniceView
         Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
         If dr.Read Then
             TxtObsah.Rtf = Trim(dr!Obsah & "")
+            CreatedByLabel.Text = ""
+            LblUpravil.Text = ""
             If Val(dr!ID_Zavedl & "") > 0 Then
                 CreatedByLabel.Text = Trim(dr!Datum_Zavedeni & "") & " - " & Core.NETCore.Users.User.JmenoUzivatele(CInt(Val(dr!ID_Zavedl & "")), "")
             End If
