@@ -81,6 +81,10 @@ Public Class FIParovaciPravidlo
             SetTlacitka()
             Exit Sub
         Catch ex As Exception
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
             Exit Sub
         End Try
