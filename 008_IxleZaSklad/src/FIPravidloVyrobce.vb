@@ -98,6 +98,10 @@ Public Class FIPravidloVyrobce
             SetTlacitka()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         End Try
     End Sub
     Private Sub SetProgress()
