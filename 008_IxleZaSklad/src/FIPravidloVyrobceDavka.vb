@@ -113,7 +113,7 @@ Public Class FIPravidloVyrobceDavka
                 ' non-numeric cell gives 0.
                 iIDVyrobce = CInt(Val(CtlDataSource1.Data(Me.cboIDVyrobce.SelectedItem.DisplayText) & ""))
 
-                ti.AddRow(False, sObjednaciKod, Me.iIDSupplier, sVyrobce, sPrefix, sTypPravidla, CInt(iOdrezatPred), CInt(iOdrezatZa), iIDVyrobce, "", "")
+                ti.AddRow(False, sObjednaciKod, Me.iIDSupplier, sVyrobce, sPrefix, sTypPravidla, CInt(Val(iOdrezatPred)), CInt(Val(iOdrezatZa)), iIDVyrobce, "", "")
                 Me.SetProgress(CtlDataSource1.DataRowsCount, i, "Probíhá import položky do diferenční databáze " & i & " z " & CtlDataSource1.DataRowsCount & "...")
                 i += 1
             Loop
