@@ -32,7 +32,9 @@ Public Class Frm_Objednavky
         Try
             ' Runs before the query is built, so an exception here skips the grid load and goes
             ' straight to the handler.
-            Dim dtTermin As Core.DateTime.IxlezaDateTime = Core.NETCore.Warehouse.SkladoveKarty.Skupina.TerminDodani(iIDSkupina)
+            Dim iIDSkupinaTermin As Integer = iIDSkupina
+            If iIDSkupinaTermin <= 0 AndAlso iIDProdukt > 0 Then iIDSkupinaTermin = Produkty.Produkt.IDSkupina(iIDProdukt)
+            Dim dtTermin As Core.DateTime.IxlezaDateTime = Core.NETCore.Warehouse.SkladoveKarty.Skupina.TerminDodani(iIDSkupinaTermin)
             If dtTermin.Valid = True Then
                 ' "dddd" adds the weekday name, as in "05.03.2024 (Tuesday)" in the current
                 ' culture.
