@@ -470,7 +470,7 @@ Partial Class Import_MinMax
         Me.chkLockMinMax.Name = "chkLockMinMax"
         Me.chkLockMinMax.Size = New System.Drawing.Size(361, 20)
         Me.chkLockMinMax.TabIndex = 369
-        Me.chkLockMinMax.Tag = "<LS:371#>"
+        Me.chkLockMinMax.Tag = ""
         Me.chkLockMinMax.Text = "Uzamknout minima a maxima"
         '
         'Import_MinMax
