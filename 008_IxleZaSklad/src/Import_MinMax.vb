@@ -115,9 +115,9 @@ Public Class Import_MinMax
                     End If
                 End If
 
-                ' idx is zero-based at this point. With 10 rows the label runs from "0 z 10" to "9
-                ' z 10".
-                Call SetProgress(CtlDataSource1.DataRowsCount, idx, "Probíhá import položky " & idx & " z " & CtlDataSource1.DataRowsCount & "...")
+                ' idx is zero-based at this point, so one is added. With 10 rows the label runs from
+                ' "1 z 10" to "10 z 10".
+                Call SetProgress(CtlDataSource1.DataRowsCount, idx + 1, "Probíhá import položky " & (idx + 1) & " z " & CtlDataSource1.DataRowsCount & "...")
                 idx = idx + 1
             End While
 
@@ -130,6 +130,10 @@ Public Class Import_MinMax
             Call SetTlacitka()
         Catch ex As Exception
             Call ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Started = False
+            Stopped = False
+            Call SetProgress()
+            Call SetTlacitka()
         End Try
     End Sub
 
