@@ -6,6 +6,7 @@ Public Class Import_Position
     Dim Loaded As Boolean = False
     Dim Started As Boolean = False
     Dim Stopped As Boolean = False
+    Dim ImportedRows As Integer = 0
 
     Public Sub New()
         InitializeComponent()
@@ -16,6 +17,7 @@ Public Class Import_Position
     End Sub
 
     Private Sub CtlDataSource1_PopulateColumns(ByVal Cols As Collection) Handles CtlDataSource1.PopulateColumns
+        ImportedRows = 0
         cbo_CisloSkupiny.Items.Clear()
         cbo_Vyrobce.Items.Clear()
         cbo_Pozice.Items.Clear()
@@ -44,7 +46,8 @@ Public Class Import_Position
     ''' </summary>
     Private Sub StartTHR()
         Try
-            Dim i As Integer
+            Dim i As Integer = ImportedRows
+            ImportedRows = 0
             Dim CisloSkupiny As String = ""
             Dim Vyrobce As String = ""
             Dim Pozice As String = ""
@@ -55,14 +58,6 @@ Public Class Import_Position
             Dim k As Integer
             With CtlDataSource1
                 Do While .Data.Read
-                    ' The row already read is skipped. Both flags are cleared so the next Start
-                    ' begins fresh.
-                    If Stopped Then
-                        Stopped = False
-                        Started = False
-                        Exit Do
-
-                    End If
                     ' Fields are looked up by the column names chosen in the combos, so each combo
                     ' needs a selection, which PopulateColumns sets. Appending "" turns a null
                     ' cell into an empty string before Trim.
@@ -96,6 +91,15 @@ Public Class Import_Position
                     ' DataRowsCount.
                     SetProgress(.DataRowsCount, i, "Probíhá import položky " & i & " z " & .DataRowsCount & "...")
                     i = i + 1
+                    ' Stop is checked once the current row is imported, so no row read is lost. The
+                    ' position is kept so the next Start continues the count from the same row.
+                    If Stopped Then
+                        ImportedRows = i
+                        Stopped = False
+                        Started = False
+                        Exit Do
+
+                    End If
                 Loop
             End With
 
@@ -108,6 +112,10 @@ Public Class Import_Position
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod())
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         End Try
     End Sub
 
