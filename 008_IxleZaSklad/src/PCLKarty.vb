@@ -31,6 +31,7 @@ Public Class PCLKarty
             ' as a dialog with no owner.
             frm.ShowDialog()
         End If
+        Return True
     End Function
 
     Public Sub ShowUI_Rezervace(ByVal IDProdukt As Integer) Implements Core.NETCore.Warehouse.SkladoveKarty.IxlezaInterface_Karta.ShowUI_Rezervace
