@@ -25,6 +25,7 @@ Public Class PCLSkupiny
         Else
             frm.ShowDialog()
         End If
+        Return True
     End Function
 
     Public Sub ShowUI_Rezervace(ByVal IDSkupina As Integer) Implements Core.NETCore.Warehouse.SkladoveKarty.IxlezaInterface_Skupina.ShowUI_Rezervace
