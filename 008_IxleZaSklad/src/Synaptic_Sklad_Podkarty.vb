@@ -221,7 +221,8 @@ Public Class Synaptic_Sklad_Podkarty
                     Call Nacist()
 
             End Select
-        Catch
+        Catch ex As Exception
+            UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
 
         End Try
     End Sub
