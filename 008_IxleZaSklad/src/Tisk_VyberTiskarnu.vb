@@ -21,11 +21,13 @@ Partial Public Class Tisk_VyberTiskarnu
     UI.GetList_AvailableDocs(iReportGroup, cboTiskopis, -1, True, True)
 
 
-    If cboTiskopis.Items.Count > 0 Then
+    If cboTiskopis.Items.Count > 1 Then
       cboTiskopis.SelectedIndex = 1
+    ElseIf cboTiskopis.Items.Count > 0 Then
+      cboTiskopis.SelectedIndex = 0
     End If
 
-    If cboTiskopis.SelectedItem.DataValue > -1 Then
+    If cboTiskopis.SelectedItem IsNot Nothing AndAlso cboTiskopis.SelectedItem.DataValue > -1 Then
 
       UI.GetList_LocalPrinters(cboTiskarna, SettingForPrint.DocumentSetting(CInt(cboTiskopis.SelectedItem.DataValue)).Printer)
 
@@ -36,7 +38,9 @@ Partial Public Class Tisk_VyberTiskarnu
     End If
 
 
-    nmCopies.Value = SettingForPrint.DocumentSetting(CInt(cboTiskopis.SelectedItem.DataValue)).Copies
+    If cboTiskopis.SelectedItem IsNot Nothing Then
+      nmCopies.Value = SettingForPrint.DocumentSetting(CInt(cboTiskopis.SelectedItem.DataValue)).Copies
+    End If
 
   End Sub
 
@@ -52,8 +56,8 @@ Partial Public Class Tisk_VyberTiskarnu
 
   Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
-    iSelectedPrinter.IDTiskopis = CInt(cboTiskopis.SelectedItem.DataValue)
-    iSelectedPrinter.NazevTiskarny = cboTiskarna.SelectedItem.DisplayText
+    iSelectedPrinter.IDTiskopis = If(cboTiskopis.SelectedItem IsNot Nothing, CInt(cboTiskopis.SelectedItem.DataValue), -1)
+    iSelectedPrinter.NazevTiskarny = If(cboTiskarna.SelectedItem IsNot Nothing, cboTiskarna.SelectedItem.DisplayText, cboTiskarna.Text)
     ' Concatenating with "" turns a null editor value into "", so Val yields 0 copies instead of
     ' throwing.
     iSelectedPrinter.PocetKopii = Val(nmCopies.Value & "")
@@ -76,7 +80,7 @@ Partial Public Class Tisk_VyberTiskarnu
   ''' Reselects the printer saved for the newly chosen template.
   ''' </summary>
   Private Sub cboTiskopis_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTiskopis.ValueChanged
-    If cboTiskopis.SelectedItem.DataValue > -1 Then
+    If cboTiskopis.SelectedItem IsNot Nothing AndAlso cboTiskopis.SelectedItem.DataValue > -1 Then
 
       UI.GetList_LocalPrinters(cboTiskarna, SettingForPrint.DocumentSetting(CInt(cboTiskopis.SelectedItem.DataValue)).Printer)
 
