@@ -154,7 +154,7 @@ Public Class Umisteni
         If Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit označené záznamy?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
 
         For I As Integer = 0 To Grd.Selected.Rows.Count - 1
-            If Val(Grd.SelectedID("Deleted") & "") = 0 Then
+            If Val(Grd.Selected.Rows(I).Cells("Deleted").Value & "") = 0 Then
                 Call Core.NETCore.Warehouse.SkladoveKarty.Karta.DeletePozice(CInt(Grd.Selected.Rows(I).Cells("ID").Value))
             End If
         Next
@@ -172,15 +172,15 @@ Public Class Umisteni
     End Property
 
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
-        ' Exceptions from Add, Delete and Export are swallowed here without any message.
+        ' Exceptions from Add, Delete and Export are passed to the error handler here.
         Try
             Select Case e.Tool.Key
                 Case "Add" : Add()
                 Case "Delete" : Delete()
                 Case "Export" : Call Core.NETCore.Exporting.DataExporter.ExportGrid(Me.Grd)
             End Select
-        Catch
-            'Nic
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
