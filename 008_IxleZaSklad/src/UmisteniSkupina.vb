@@ -61,7 +61,7 @@ Public Class UmisteniSkupina
 
 
     ''' <summary>
-    ''' Raised with the number of rows in Grd after each load in a grid mode.
+    ''' Raised with the number of rows in the loaded grid after each load in a grid mode.
     ''' </summary>
     Public Event OnLoadItems(ByVal Items As Integer)
 
@@ -161,9 +161,8 @@ Public Class UmisteniSkupina
 
             ' Nastaveni UI
             Set_Tlacitka()
-            ' The count always comes from Grd, also in mode 3 where the rows are loaded into
-            ' grdDynamic.
-            RaiseEvent OnLoadItems(Grd.Rows.Count)
+            ' The count comes from grdDynamic in mode 3 and from Grd otherwise.
+            RaiseEvent OnLoadItems(If(UltraTabControl1.Tabs(2).Selected, grdDynamic.Rows.Count, Grd.Rows.Count))
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
             Return
@@ -310,7 +309,7 @@ Public Class UmisteniSkupina
         If Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit označené záznamy?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Return
 
         For Idx As Integer = 0 To Grd.Selected.Rows.Count - 1
-            If Grd.SelectedID("Deleted") = 0 Then
+            If Grd.Selected.Rows(Idx).Cells("Deleted").Value = 0 Then
                 Warehouse.SkladoveKarty.Skupina.DeletePozice(Grd.Selected.Rows(Idx).Cells("ID").Value)
             End If
         Next
@@ -330,8 +329,8 @@ Public Class UmisteniSkupina
     End Property
 
     ''' <summary>
-    ''' The empty Catch swallows any error from Add, Delete or Export; keys without a case do
-    ''' nothing.
+    ''' Any error from Add, Delete or Export is reported and the list reloaded; keys without a
+    ''' case do nothing.
     ''' </summary>
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
         Try
@@ -344,7 +343,9 @@ Public Class UmisteniSkupina
                     ' Export always takes Grd, whichever tab is shown.
                     Core.NETCore.Exporting.DataExporter.ExportGrid(Grd)
             End Select
-        Catch
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Nacist()
         End Try
     End Sub
 
