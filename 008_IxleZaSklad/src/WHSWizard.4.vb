@@ -16,6 +16,12 @@ Partial Public Class WHSWizard
     Inherits Ixleza.Controls.IForm
 
     Private Sub GrdData_AfterExitEditMode(sender As Object, e As EventArgs) Handles GrdData.AfterExitEditMode
+        ' Applies the Min <= Max rule for an edited Max once its value is complete. Tag 1 marks a Max
+        ' edited since the last save, as CellChange sets it.
+        Dim cell As UltraGridCell = GrdData.ActiveCell
+        If cell IsNot Nothing AndAlso cell.Column.Key.Contains("Max_") AndAlso Val(CStr(cell.Tag) & "") = 1 Then
+            Grd_CellChange(GrdData, New CellEventArgs(cell))
+        End If
 
     End Sub
 
@@ -95,6 +101,13 @@ Partial Public Class WHSWizard
                     ' Skips the source warehouse so it is not written onto itself.
                     If Not (_coll = _col) Then
                         e.Cell.Row.Cells("Min_" & _coll).Value = e.Cell.Row.Cells("Min_" & _col).Value
+                        e.Cell.Row.Cells("Min_" & _coll).Appearance = GrdData.DisplayLayout.Appearances("EditedCell")
+                        e.Cell.Row.Cells("Min_" & _coll).Tag = 1
+                        If e.Cell.Row.Cells("Max_" & _coll).Value < e.Cell.Row.Cells("Min_" & _coll).Value Then
+                            e.Cell.Row.Cells("Max_" & _coll).Value = e.Cell.Row.Cells("Min_" & _coll).Value
+                            e.Cell.Row.Cells("Max_" & _coll).Appearance = GrdData.DisplayLayout.Appearances("EditedCell")
+                            e.Cell.Row.Cells("Max_" & _coll).Tag = 1
+                        End If
                     End If
                 Next
             End If
@@ -117,8 +130,8 @@ Partial Public Class WHSWizard
                 e.Cell.Row.Cells("MaxOrig_" & _col).Appearance = GrdData.DisplayLayout.Appearances("CellTrendSame")
             End If
 
-            ' Keeps Min <= Max from this side. A Min above the new Max is lowered to it.
-            If e.Cell.Row.Cells("Min_" & _col).Value > e.Cell.Value Then
+            ' Keeps Min <= Max from this side. A Min above the new Max is lowered to it once editing ends.
+            If Not e.Cell.IsInEditMode AndAlso e.Cell.Row.Cells("Min_" & _col).Value > e.Cell.Value Then
                 e.Cell.Row.Cells("Min_" & _col).Value = e.Cell.Value
 
                 e.Cell.Row.Cells("Min_" & _col).Appearance = GrdData.DisplayLayout.Appearances("EditedCell")

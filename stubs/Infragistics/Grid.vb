@@ -811,6 +811,12 @@ Namespace Infragistics.Win.UltraWinGrid
             Row_ = row : Column_ = column
         End Sub
         Public Property ButtonAppearance As New Appearance
+        Public ReadOnly Property IsInEditMode As Boolean
+            Get
+                Dim c = Shown
+                Return c IsNot Nothing AndAlso c.IsInEditMode
+            End Get
+        End Property
         Private ReadOnly Property Shown As DataGridViewCell
             Get
                 If Column_.Shown Is Nothing OrElse Column_.Shown.DataGridView Is Nothing Then Return Nothing
