@@ -461,7 +461,7 @@ Partial Public Class WHSWizard
         ' per row.
         Me.GrdData.BeginUpdate()
 
-        For Each row As Infragistics.Win.UltraWinGrid.UltraGridRow In Me.GrdData.Rows
+        For Each row As Infragistics.Win.UltraWinGrid.UltraGridRow In Me.GrdData.Rows.GetAllNonGroupByRows()
             If Val(row.Cells("Priority").Value & "") >= Me.tbPriority.Value Then
                 row.Hidden = False
             Else
