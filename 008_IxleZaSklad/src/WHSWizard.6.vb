@@ -184,9 +184,9 @@ Partial Public Class WHSWizard
     Private Sub ShowProgress(ByVal Max As Integer, ByVal Val As Integer, ByVal Text As String)
         Me.pg1.Maximum = Max
         Me.pg1.Value = Val
-        ' DoEvents repaints the progress bar during the long save loop. It also lets other queued
+        ' Refresh repaints the progress bar during the long save loop without letting other queued
         ' UI events run in the middle of the loop.
-        Application.DoEvents()
+        Me.pg1.Refresh()
 
     End Sub
 
@@ -263,6 +263,7 @@ Partial Public Class WHSWizard
         Else
             ' With no product selected, the replacement grid and the label are cleared.
             grdNahrady.DataSource = Nothing
+            PrevSelectedID = -1
             lblDetailItem.Text = "---"
 
 
