@@ -139,7 +139,7 @@ Partial Public Class WHSWizard
                 uMax.CellActivation = Infragistics.Win.UltraWinGrid.Activation.AllowEdit
                 uMax.CellActivation = Infragistics.Win.UltraWinGrid.Activation.NoEdit
                 Dim uMaxOrig As Infragistics.Win.UltraWinGrid.UltraGridColumn = .Columns("MaxOrig_" & iSkladID & "")
-                uMaxOrig.Header.Caption = "Min" & vbNewLine & "(aktivní)"
+                uMaxOrig.Header.Caption = "Max" & vbNewLine & "(aktivní)"
                 uMaxOrig.CellAppearance.TextHAlign = Infragistics.Win.HAlign.Center
                 uMaxOrig.Format = "#0.00"
                 uMaxOrig.Group = e.Layout.Bands(0).Groups("WHS_" & iSkladID)
