@@ -77,6 +77,7 @@ Public Class ctlDataSourceDodavatele
                     Prov = Replace("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & FileName & " ", "'", """")
                 Case "Dbase"
                     iImportType = ImportType.Dbase
+                    Prov = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Path.GetDirectoryName(FileName) & ";Extended Properties=dBASE IV;"
                 Case "CSVSemiColonDelimiter"
                     iImportType = ImportType.CSVSemiColonDelimiter
                 Case "CSVSemiColonEquateDelimiter"
@@ -158,6 +159,7 @@ Public Class ctlDataSourceDodavatele
 
                     Dim strmFile As System.IO.StreamReader
                     strmFile = System.IO.File.OpenText(iFile)
+                    Try
 
                     Dim ds As New DataSet()
 
@@ -229,7 +231,9 @@ Public Class ctlDataSourceDodavatele
 
                     Dim rd As New DataTableReader(ds.Tables(0))
                     Me.rd = New DataTableReader(ds.Tables("Import"))
-                    strmFile.Close()
+                    Finally
+                        strmFile.Close()
+                    End Try
 
                 Case Else
                     For Each Col As DataRow In cn.GetSchema("Columns", (New String() {Nothing, Nothing, cbo_Databaze.SelectedItem.DataValue, Nothing})).Rows
