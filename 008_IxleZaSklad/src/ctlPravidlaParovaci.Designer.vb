@@ -213,7 +213,7 @@ Partial Class ctlPravidlaParovaci
         Appearance8.Image = My.Resources.Resources.Save_Move_Down1
         ButtonTool23.SharedPropsInternal.AppearancesSmall.Appearance = Appearance8
         ButtonTool23.SharedPropsInternal.Caption = "Import (dávka)"
-        ButtonTool23.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlI
+        ButtonTool23.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlShiftI
         ButtonTool23.SharedPropsInternal.Tag = "<LS:299#>"
         Me.TmParovaciPravidla.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {ButtonTool9, ButtonTool10, ButtonTool11, ButtonTool12, ButtonTool13, ButtonTool14, ButtonTool15, PopupMenuTool2, LabelTool1, ButtonTool23})
         '
