@@ -216,7 +216,7 @@ Partial Class ctlPravidlaVyrobcu
         Appearance83.Image = My.Resources.Resources.Save_Move_Down1
         ButtonTool93.SharedPropsInternal.AppearancesSmall.Appearance = Appearance83
         ButtonTool93.SharedPropsInternal.Caption = "Import (dávka)"
-        ButtonTool93.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlI
+        ButtonTool93.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlShiftI
         ButtonTool93.SharedPropsInternal.Tag = "<LS:299#>"
         Me.TmPravidlaVyrobcu.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {ButtonTool79, ButtonTool80, ButtonTool81, ButtonTool82, ButtonTool83, ButtonTool84, ButtonTool85, LabelTool35, PopupMenuTool2, ButtonTool93})
         '
