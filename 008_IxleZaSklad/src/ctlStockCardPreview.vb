@@ -57,6 +57,7 @@ Public Class ctlStockCardPreview
         Me.Cursor = Cursors.Default
         MainForm.GetNew.SetCursor(Cursors.Default)
         Application.DoEvents()
+        BGLoader.Dispose()
     End Sub
     Private Sub BGLoader_ReportProgress(ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BGLoader.ReportProgress
         ' Only 0 and 100 are acted on; the control may already be disposed when the background
@@ -66,7 +67,6 @@ Public Class ctlStockCardPreview
         ElseIf e.ProgressPercentage = 100 Then
             If Not Me.IsDisposed Then UserInterface.UI.InsideProgressHide(Me)
         End If
-        BGLoader.Dispose()
     End Sub
 
     ''' <summary>
@@ -107,8 +107,8 @@ Public Class ctlStockCardPreview
             ' With no cards found the loop adds nothing and an empty command is passed to the
             ' loader.
             For f As Integer = 1 To Ids.Count
-                sCommand = sCommand & " SELECT Karty.ID_SkladKarta, Karty.Dodavatel_Zkratka  "
-                For m As Integer = 1 To 12
+                sCommand = sCommand & " SELECT Karty.ID_SkladKarta, Karty.Dodavatel_Zkratka, "
+                For m As Integer = 0 To 12
                     sCommand = sCommand & " Info_" & CStr(m) & ".Mnozstvi as Mnozstvi_" & CStr(m) & ", "
                     sCommand = sCommand & " Info_" & CStr(m) & ".CenaPoSleve as CenaPoSleve_" & CStr(m) & ", "
                     sCommand = sCommand & " Info_" & CStr(m) & ".Marze as Marze_" & CStr(m) & ", "
@@ -116,9 +116,9 @@ Public Class ctlStockCardPreview
                 ' The constant column closes the select list after the trailing comma left by the
                 ' last month.
                 sCommand = sCommand & " '' as Informace "
-                ' Every branch of the union starts from this control's own card ID, not from the
-                ' group card in Ids, and every month is joined onto it.
-                sCommand = sCommand & "FROM     (SELECT " & Me.iIDSkladKarta & " as ID_SkladKarta ) Karty "
+                ' Every branch of the union starts from the group card in Ids with its supplier,
+                ' and every month is joined onto it.
+                sCommand = sCommand & "FROM     (SELECT SKLAD_Karty.ID as ID_SkladKarta, v_Kontakty_Nazev.Dodavatel_Zkratka FROM SKLAD_Karty JOIN SKLAD_Produkty ON SKLAD_Produkty.ID=SKLAD_Karty.ID_Produkt LEFT JOIN V_Kontakty_Nazev ON v_Kontakty_Nazev.ID=SKLAD_Produkty.ID_Dodavatel WHERE SKLAD_Karty.ID=" & Ids.Item(f) & ") Karty "
                 ' The offset m picks documents whose year and month equal those m months before
                 ' the server's current date, so m = 0 is the current month.
                 For m As Integer = 0 To 12
