@@ -91,7 +91,7 @@ Partial Class frmCreateMinicross
         Me.btnStart.Name = "btnStart"
         Me.btnStart.Size = New System.Drawing.Size(114, 50)
         Me.btnStart.TabIndex = 380
-        Me.btnStart.Tag = "<LS:252#>"
+        Me.btnStart.Tag = ""
         Me.btnStart.Text = "Start"
         '
         'UltraLabel1
