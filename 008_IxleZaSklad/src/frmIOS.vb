@@ -24,9 +24,10 @@ Public Class frmIOS
     End Sub
 
     Private Sub SelectSupplier()
-        IDDodavatel = PCLInterface_Partneri.GetNew.List
+        Dim NoveIDDodavatel As Integer = PCLInterface_Partneri.GetNew.List
         ' Values below 1 stop here, so the labels, settings and tabs are not refreshed.
-        If IDDodavatel < 1 Then Exit Sub
+        If NoveIDDodavatel < 1 Then Exit Sub
+        IDDodavatel = NoveIDDodavatel
 
         lblIDDodavatele.Text = IDDodavatel
         lblNazevDodavatele.Text = Core.NETCore.Partneri.Partner.Nazev(IDDodavatel)
