@@ -196,7 +196,7 @@ Public Class frmList_Karty
                         "JOIN " &
                         "(SELECT ID " &
                         "FROM DOKLADY_Prijemky with (nolock) " &
-                        "WHERE Datum>='" & Format(iFilterSetting.NeprodaneOd, "dd.MM.yyyy") & " 00:00:01' AND Datum<='" & Format(iFilterSetting.NeprodaneDo, "dd.MM.yyyy") & " 23:59:59') DOKLADY_Prijemky" &
+                        "WHERE Datum>='" & Format(iFilterSetting.NeprodaneOd, "dd.MM.yyyy") & " 00:00:00' AND Datum<='" & Format(iFilterSetting.NeprodaneDo, "dd.MM.yyyy") & " 23:59:59') DOKLADY_Prijemky" &
                         " ON DOKLADY_Polozky.ID_Prijemka=DOKLADY_Prijemky.ID" &
                         " GROUP BY DOKLADY_Polozky.ID_SkladKarta) ProdejZaObdobi " &
                         "           ON ProdejZaObdobi.ID_SkladKarta = SKLAD_Karty.ID "
@@ -215,7 +215,7 @@ Public Class frmList_Karty
                         "JOIN " &
                         "(SELECT ID " &
                         "FROM DOKLADY_Prijemky with (nolock) " &
-                        "WHERE Datum>='" & Format(iFilterSetting.NakoupeneOd, "dd.MM.yyyy") & " 00:00:01' " &
+                        "WHERE Datum>='" & Format(iFilterSetting.NakoupeneOd, "dd.MM.yyyy") & " 00:00:00' " &
                         "AND " &
                         "Datum<='" & Format(iFilterSetting.NakoupeneDo, "dd.MM.yyyy") & " 23:59:59') DOKLADY_Prijemky" &
                         " ON DOKLADY_Polozky.ID_Prijemka=DOKLADY_Prijemky.ID" &
@@ -468,10 +468,12 @@ Public Class frmList_Karty
     End Sub
 
     Private Sub Delete()
-        If Core.NETCore.Warehouse.SkladoveKarty.Karta.IsDeletable(Me.IxleZaGrid1.SelectedID("ID")) = False Then
-            Ixleza.Controls.UI.MsgboxTranslated("Kartu nelze odstranit.", MsgBoxStyle.Information, Nothing, "")
-            Exit Sub
-        End If
+        For Each idKontrola As Integer In Me.IxleZaGrid1.SelectedIDs
+            If Core.NETCore.Warehouse.SkladoveKarty.Karta.IsDeletable(idKontrola) = False Then
+                Ixleza.Controls.UI.MsgboxTranslated("Kartu nelze odstranit.", MsgBoxStyle.Information, Nothing, "")
+                Exit Sub
+            End If
+        Next
 
         ' Any answer other than Yes, including Cancel, deletes nothing. The list is reloaded once
         ' after all deletions.
@@ -557,7 +559,9 @@ Public Class frmList_Karty
 
                         ' The transfer is created before its items because each item needs the new
                         ' transfer ID.
-                        Dim idnewPrevod As Integer = Core.NETCore.Warehouse.Transfer.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, idSkladNovy, "Automatizovaný převod se skladových karet")
+                        Dim idnewPrevod As Integer
+                        Try
+                        idnewPrevod = Core.NETCore.Warehouse.Transfer.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, idSkladNovy, "Automatizovaný převod se skladových karet")
                         Dim i As Integer
                         For i = 0 To Me.IxleZaGrid1.Selected.Rows.Count - 1
                             Dim idKarta As Integer = Val(Me.IxleZaGrid1.Selected.Rows(i).Cells("ID").Value & "")
@@ -570,6 +574,10 @@ Public Class frmList_Karty
                             End If
 
                         Next
+                        Catch
+                            Core.NETCore.UserInterface.UI.TaskHide()
+                            Throw
+                        End Try
 
                         ' The progress task is hidden before the new transfer is opened for
                         ' editing.
