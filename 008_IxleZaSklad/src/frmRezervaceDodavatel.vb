@@ -172,7 +172,7 @@ Public Class frmRezervaceDodavatel
         e.Layout.Bands(0).Columns(0).Hidden = True
         e.Layout.Bands(0).Columns(1).Hidden = True
         e.Layout.Bands(0).Columns(2).Hidden = True
-        e.Layout.Bands(0).Columns("Typ").Hidden = True
+        e.Layout.Bands(0).Columns("Typ").Hidden = False
 
         e.Layout.Bands(0).Columns("ValidTo").Hidden = True
 
