@@ -25,6 +25,7 @@ Partial Public Class frmSkladovaKarta
             Dim cmdNum As New SqlCommand("SELECT * from SKLAD_Karty with (nolock) where ID=@ID", core_db.Connection)
             cmdNum.Parameters.AddWithValue("@ID", iID)
             Dim rdNum As SqlDataReader = cmdNum.ExecuteReader
+            Try
 
             If rdNum.Read Then
                 ' Limits are loaded from the card only when the priority setting is 2 or 3. The
@@ -50,9 +51,11 @@ Partial Public Class frmSkladovaKarta
                 End If
             End If
 
+            Finally
             ' An open SqlDataReader blocks other commands on the same connection, so it is closed
             ' before the lookups that follow.
             core_db.Close(rdNum, cmdNum)
+            End Try
 
             lblKodProduktu.Text = Core.NETCore.Produkty.Produkt.KodProduktu(IDProdukt)
             lblKodSkupiny.Text = Core.NETCore.Produkty.Produkt.KodProduktu(IDSkupina)
@@ -106,8 +109,12 @@ Partial Public Class frmSkladovaKarta
     End Sub
 
     Public Sub Ulozit()
-        ' Min and max are written on every save, whatever the editors' Enabled state.
-        Core.NETCore.Warehouse.SkladoveKarty.Karta.SetMinimumMaximum(iID, nm_Minimum.Value, nm_Maximum.Value, 0)
+        ' Min and max are written only when the priority setting let Nacist load them, whatever
+        ' the editors' Enabled state.
+        If setting.SettingForSkladProdukty.PrioritaMinMaxZustatkuSkladovaKarta = 2 Or _
+           setting.SettingForSkladProdukty.PrioritaMinMaxZustatkuSkladovaKarta = 3 Then
+            Core.NETCore.Warehouse.SkladoveKarty.Karta.SetMinimumMaximum(iID, nm_Minimum.Value, nm_Maximum.Value, 0)
+        End If
 
         ' Simplified location is written only for these two location types. Other types leave it
         ' untouched.
@@ -399,9 +406,10 @@ Partial Public Class frmSkladovaKarta
     Private Sub btnPrintStitek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintStitek.Click
 
         Try
-            ' Any exception from the print dialog is swallowed.
+            ' Any exception from the print dialog goes to the error handler.
             Core.Printing.UI.PrintDialog(203, iID, "Štítek na zboží", Me, -1)
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
