@@ -97,10 +97,12 @@ Public Class frmSkladovaSkupina
 
     Private Sub Ulozit()
 
-        Core.NETCore.Warehouse.SkladoveKarty.Skupina.Minimum(Me.iIDSkupina, Me.iIDSklad) = nm_Minimum.Value
-        Core.NETCore.Warehouse.SkladoveKarty.Skupina.Maximum(Me.iIDSkupina, Me.iIDSklad) = nm_Maximum.Value
-        ' Runs on every OK close. It writes the editor values even when iJeMinNaSkupine left them
-        ' unloaded and disabled.
+        If iJeMinNaSkupine Then
+            Core.NETCore.Warehouse.SkladoveKarty.Skupina.Minimum(Me.iIDSkupina, Me.iIDSklad) = nm_Minimum.Value
+            Core.NETCore.Warehouse.SkladoveKarty.Skupina.Maximum(Me.iIDSkupina, Me.iIDSklad) = nm_Maximum.Value
+        End If
+        ' Runs on every OK close. The editor values are written only when iJeMinNaSkupine loaded
+        ' them.
         CtlSeasonMinMax1.Save()
 
     End Sub
@@ -153,13 +155,13 @@ Public Class frmSkladovaSkupina
 
         ' These checks run after the pair above and decide the final state. They use the rounded
         ' label text, so 0.04 reserved shows "0.0" and leaves the button disabled.
-        If Val(lblRezervace.Text) > 0 Then
+        If CDbl(lblRezervace.Text) > 0 Then
             btnRezervace.Enabled = True
         Else
             btnRezervace.Enabled = False
         End If
 
-        If Val(lblObjednanouDodavatele.Text) > 0 Then
+        If CDbl(lblObjednanouDodavatele.Text) > 0 Then
             btnObjednavky.Enabled = True
         Else
             btnObjednavky.Enabled = False
@@ -178,6 +180,7 @@ Public Class frmSkladovaSkupina
     Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
         Dim frmNewPrint As New Tisk_SkladovaKarta_Top(Me.iIDSkupina)
         frmNewPrint.ShowDialog()
+        frmNewPrint.Dispose()
         frmNewPrint = Nothing
     End Sub
 
@@ -188,6 +191,7 @@ Public Class frmSkladovaSkupina
             Case "Tisk"
                 Dim frmNewPrint As New Tisk_SkladovaKarta_Top(Me.iIDSkupina)
                 frmNewPrint.ShowDialog()
+                frmNewPrint.Dispose()
             Case "Oprava"
                 ' Only a supervisor may run the movement repair. Nacist reloads afterwards so the
                 ' card shows the repaired figures.
