@@ -35,6 +35,8 @@ Public Class pv_Detail
     End Sub
 
     Private Sub Nacist()
+        InfoLabel1.SetInfoText("", 0)
+        InfoLabel1.Visible = False
         ' An ID below 1 means no order. The overlay is stretched over the whole control so that it
         ' hides the grid and the headers.
         If iIDObjednavka < 1 Then
@@ -346,7 +348,7 @@ Public Class pv_Detail
         Call Nacist()
         ' The shortage warning is set by Grd_InitializeRow during the reload just above. Any row
         ' whose quantity to ship exceeds stock therefore stops the issue note from being created.
-        ' Only Nacist(Integer) hides the warning again; Nacist() leaves it as it was.
+        ' Both Nacist overloads hide the warning before the rows are reloaded.
         If InfoLabel1.Visible Then Exit Sub
         ' Kept disabled while the note is created, so a second click cannot start another one.
         BtnVydejka.Enabled = False
