@@ -50,7 +50,7 @@ Public Class pv_Objednavky
             ' session's IDSklad is listed.
             Dim Sql_Str As String = "SELECT      " &
                             "OBJEDNAVKY.ID ," &
-                            "           CASE WHEN year(OBJEDNAVKY.Datum)=Year(GetDate()) AND month(OBJEDNAVKY.Datum)=month(GetDate()) AND Day(OBJEDNAVKY.Datum)=Day(GetDate()) THEN 'Dnes' WHEN year(OBJEDNAVKY.Datum)=Year(GetDate()) AND month(OBJEDNAVKY.Datum)=month(GetDate()) AND Day(OBJEDNAVKY.Datum)=Day(GetDate())-1 THEN ' Včera' ELSE '  Starší' END as GroupByDate, " &
+                            "           CASE WHEN year(OBJEDNAVKY.Datum)=Year(GetDate()) AND month(OBJEDNAVKY.Datum)=month(GetDate()) AND Day(OBJEDNAVKY.Datum)=Day(GetDate()) THEN 'Dnes' WHEN DATEDIFF(day, OBJEDNAVKY.Datum, GetDate())=1 THEN ' Včera' ELSE '  Starší' END as GroupByDate, " &
                             vbTab & vbTab & "                   right(OBJEDNAVKY.Cislo_Objednavky,4) as CisloKratke, " &
                             "                   OBJEDNAVKY.Cislo_Objednavky as Cislo , " &
                             "                    OBJEDNAVKY.Datum, " &
@@ -100,9 +100,10 @@ Public Class pv_Objednavky
 SELTRUE:
             ' Raised whether or not the selection was restored.
             RaiseEvent ItemsCountChange(Grd.Rows.Count)
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
-        ' Runs after the swallowed exception as well, so the cursors and InLoading are always
+        ' Runs after a failed load as well, so the cursors and InLoading are always
         ' reset.
         Application.DoEvents()
         Me.Cursor = Cursors.Default
