@@ -62,7 +62,7 @@ Public Class AX_Seznam_Prijemky
                      "             DOKLADY_Prijemky.ID_Sklad, " & _
                      "             DOKLADY_Prijemky.ID_Stredisko, " & _
                      "             DOKLADY_Prijemky.ID_Dodavatel, " & _
-                     "             DOKLADY.ID as IDDanovyDoklad ,  " & _
+                     "             DOKLADY_Danove.ID as IDDanovyDoklad ,  " & _
                      "          1 as JeZauctovano ," & _
                      "          '' as Zauctovano," & _
                      "          CASE WHEN ID_Typ=1 THEN 'Příjemka' WHEN ID_Typ=4 THEN 'Převod ze skladu' ELSE '' END as Typ , " & _
