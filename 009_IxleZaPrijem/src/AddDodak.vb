@@ -63,9 +63,10 @@ Public Class AddDodak
 #Region "Nacteni"
 
     Public Sub Nacist()
+        Dim SqlRead As SqlClient.SqlDataReader = Nothing
         Try
             Dim SqlComm As New SqlClient.SqlCommand("SELECT * from DOKLADY_VAZBY_DodaciListy WHERE ID=" & iID, NETCore.Database.Connection)
-            Dim SqlRead As SqlClient.SqlDataReader = SqlComm.ExecuteReader
+            SqlRead = SqlComm.ExecuteReader
 
             ' If there is no row for iID, the controls keep their designer defaults.
             If SqlRead.Read Then
@@ -79,6 +80,7 @@ Public Class AddDodak
             NETCore.Database.Close(SqlRead, SqlComm)
 
         Catch
+            If SqlRead IsNot Nothing AndAlso Not SqlRead.IsClosed Then SqlRead.Close()
             Ixleza.Controls.UI.MsgboxTranslated("Chyba v : " & Reflection.MethodBase.GetCurrentMethod.ToString & " " & Err.ToString, MsgBoxStyle.Exclamation, Nothing, "")
         End Try
     End Sub
@@ -110,6 +112,7 @@ Public Class AddDodak
             NETCore.Database.Close(SqlComm)
 
         Catch
+            Me.DialogResult = DialogResult.None
             Ixleza.Controls.UI.MsgboxTranslated("Chyba v : " & Reflection.MethodBase.GetCurrentMethod.ToString & " " & Err.ToString, MsgBoxStyle.Exclamation, Nothing, "")
         End Try
     End Sub
@@ -121,7 +124,8 @@ Public Class AddDodak
 
     Private Function ValidateForm() As Boolean
         If DT_Od.Value Is Nothing Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(910), MsgBoxStyle.OkOnly Or DT_Od.Focus(), Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(910), MsgBoxStyle.OkOnly, Nothing, "")
+            DT_Od.Focus()
             Return False
         End If
 
@@ -175,6 +179,7 @@ Public Class AddDodak
                 'Validace
                 If ValidateForm() Then
                     Ulozit()
+                    If Me.DialogResult <> DialogResult.OK Then e.Cancel = True
                 Else
                     Me.DialogResult = DialogResult.None
                     e.Cancel = True
@@ -240,6 +245,7 @@ Public Class AddDodak
             NETCore.Database.Close(SqlRead, SqlComm)
 
         Catch
+            MaDokladJinouVazbu = True
             Ixleza.Controls.UI.MsgboxTranslated("Chyba v : " & Reflection.MethodBase.GetCurrentMethod.ToString & " " & Err.ToString, MsgBoxStyle.Exclamation, Nothing, "")
         End Try
     End Function
