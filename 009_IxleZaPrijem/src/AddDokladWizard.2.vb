@@ -249,6 +249,7 @@ Partial Public Class AddDokladWizard
         Try
             If IDKontakt > 0 Then
                 Me.CboDruhDokladu.Enabled = True
+                Me.ChkCiziMena.Enabled = True
                 ' Pokud se jedná o o zemi jinou než ČR, např Německo, nebo Praha,
                 ' tak nastav měnu a kurz, podle zadaného zákazníky na 2.nadpisu
                 Dim iDefault As Integer = Partner.IDCurrency(Me.ctlDodavatel.IDKontakt)
@@ -257,6 +258,9 @@ Partial Public Class AddDokladWizard
                     ' Changing ChkCiziMena fires SetTlacitka, which enables or disables the
                     ' currency and rate fields.
                     Me.ChkCiziMena.Checked = True
+                    Me.CboMena1.Enabled = True
+                    Me.nm_Kurz.Enabled = True
+                    Me.nm_KurzDPH.Enabled = Me.OptFaktura.Checked
                     Ciselnik.FillList(CiselnikyEnum.Cis_Mena, Me.CboMena1, 2, iDefault, True)
 
                     ' A VAT payer outside the home region starts with "without VAT" checked,
