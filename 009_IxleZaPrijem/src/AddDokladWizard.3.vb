@@ -278,6 +278,8 @@ Partial Class AddDokladWizard
                     chkUseEDI.Checked = False
                     Exit Sub
                 End If
+            Else
+                Core.NETCore.UserInterface.UI.TaskHide()
             End If
 
         End If
