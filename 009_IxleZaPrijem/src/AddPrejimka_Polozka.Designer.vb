@@ -348,7 +348,7 @@ Option Explicit On
         Me.nm_MJFyzickyRozdil.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
         Me.nm_MJFyzickyRozdil.FormatString = "### ##0.000"
         Me.nm_MJFyzickyRozdil.Location = New System.Drawing.Point(330, 145)
-        Me.nm_MJFyzickyRozdil.MaskInput = "n.nnn"
+        Me.nm_MJFyzickyRozdil.MaskInput = "-nnnnn.nnn"
         Me.nm_MJFyzickyRozdil.Name = "nm_MJFyzickyRozdil"
         Me.nm_MJFyzickyRozdil.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
         Me.nm_MJFyzickyRozdil.ReadOnly = True
@@ -496,7 +496,7 @@ Option Explicit On
         Me.nm_MJObjednavkovyRozdil.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
         Me.nm_MJObjednavkovyRozdil.FormatString = "### ##0.000"
         Me.nm_MJObjednavkovyRozdil.Location = New System.Drawing.Point(330, 166)
-        Me.nm_MJObjednavkovyRozdil.MaskInput = "n.nnn"
+        Me.nm_MJObjednavkovyRozdil.MaskInput = "-nnnnn.nnn"
         Me.nm_MJObjednavkovyRozdil.Name = "nm_MJObjednavkovyRozdil"
         Me.nm_MJObjednavkovyRozdil.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
         Me.nm_MJObjednavkovyRozdil.ReadOnly = True
