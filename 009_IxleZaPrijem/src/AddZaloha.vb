@@ -42,10 +42,11 @@ Public Class AddZaloha
     End Sub
 
     Public Sub Nacist()
+        Dim myCmd As New SqlCommand("SELECT * from DOKLADY_VAZBY_Zalohy WHERE ID=" & iID, Database.Connection)
+        Dim objRead As SqlDataReader = Nothing
         Try
 
-            Dim myCmd As New SqlCommand("SELECT * from DOKLADY_VAZBY_Zalohy WHERE ID=" & iID, Database.Connection)
-            Dim objRead As SqlDataReader = myCmd.ExecuteReader
+            objRead = myCmd.ExecuteReader
 
             If objRead.Read Then
 
@@ -78,10 +79,11 @@ Public Class AddZaloha
                 End If
             End If
 
-            Database.Close(objRead, myCmd)
-            SetTlacitka()
         Catch ex As Exception
             HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        Finally
+            Database.Close(objRead, myCmd)
+            SetTlacitka()
         End Try
     End Sub
 
