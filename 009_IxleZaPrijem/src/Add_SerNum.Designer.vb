@@ -46,7 +46,7 @@ Partial Class Add_SerNum
         Me.TxtNazev.Name = "TxtNazev"
         Me.TxtNazev.Size = New System.Drawing.Size(276, 26)
         Me.TxtNazev.TabIndex = 273
-        Me.TxtNazev.Text = "5640966"
+        Me.TxtNazev.Text = ""
         '
         'Label9
         '
