@@ -11,6 +11,8 @@ Public Class Add_SerNum
 
     Private iID As Integer = -1
 
+    Private bSaveFailed As Boolean = False
+
     Public Sub New(ByVal ID As Integer, ByVal IDPolozka As Integer, ByVal IDProdukt As Integer, ByVal IDSkupina As Integer, ByVal IDDoklad As Integer, ByVal AddNewMode As Boolean)
         MyBase.New()
 
@@ -67,6 +69,8 @@ Public Class Add_SerNum
 
         Dim objCommand As New SqlCommand
 
+        bSaveFailed = False
+
         objCommand.Connection = CORE.NETCore.Database.Connection
 
         Try
@@ -84,6 +88,7 @@ Public Class Add_SerNum
         Catch ex As Exception
 
             CORE.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            bSaveFailed = True
 
         Finally
 
@@ -143,6 +148,7 @@ Public Class Add_SerNum
             Case DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
+                    If bSaveFailed Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
@@ -150,15 +156,19 @@ Public Class Add_SerNum
             Case DialogResult.Retry
                 If ValidateForm() Then
                     Ulozit()
+                    If bSaveFailed Then
+                        e.Cancel = True
+                        Return
+                    End If
 
                     ' Retry opens the next entry modally from inside this closing handler, with a
                     ' new ID and add-new mode, so each "save and new" nests one more dialog until
                     ' one is closed another way.
-                    With New Add_SerNum(CORE.NETCore.Database.NewID("DOKLADY_Polozky_Sernum"), iIDPolozka, iIDProdukt, iIDSkupina, iIDDoklad, True)
+                    Using frmNext As New Add_SerNum(CORE.NETCore.Database.NewID("DOKLADY_Polozky_Sernum"), iIDPolozka, iIDProdukt, iIDSkupina, iIDDoklad, True)
 
-                        .ShowDialog()
+                        frmNext.ShowDialog()
 
-                    End With
+                    End Using
                 Else
                     e.Cancel = True
                 End If
