@@ -54,8 +54,11 @@ Public Class Add_SerNum_BarCode
             mdSC.ExecuteNonQuery()
 
         Catch ex As Exception
-            ' A failed save is reported here and not rethrown, so the form still closes.
+            ' A failed save is reported here and not rethrown. The form still closes, but as
+            ' cancelled, and in add mode the pending row is deleted.
             HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+            If AddNewMode Then DeleteOnCancelNew()
         Finally
 
             Core.NETCore.Database.Close(mdSC)
