@@ -4,6 +4,7 @@ Public Class Add_ZalohaDPHDoklad
     Private iID As Integer = -1
     Private iIDZaloha As Integer = -1
     Private AddNewMode As Boolean = False
+    Private bUlozeno As Boolean = False
 
     ''' <summary>
     ''' The row with ID must already exist, since Ulozit only updates it. AddNewMode marks a row
@@ -75,6 +76,7 @@ Public Class Add_ZalohaDPHDoklad
                     "Z_Castka_Celkem=" & NETCore.Database.cSQLnum(Me.DDZaloha_Celkem_Zakladni.Value) & " " &
                     "WHERE ID=" & iID
             Gcmd.ExecuteNonQuery()
+            bUlozeno = True
 
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
@@ -93,6 +95,7 @@ Public Class Add_ZalohaDPHDoklad
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
+                    If Not bUlozeno Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
