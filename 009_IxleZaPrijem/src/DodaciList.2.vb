@@ -582,7 +582,7 @@ Partial Public Class DodaciList
             Case Core.NETCore.Doklady.LevelLock.LevelLockLevels.Level05
                 If Core.NETCore.Users.AccessRightManager.OveritOpravneni(242) = False Then Cancel = True 'Úèetní zauètování
                 'PØEVEDENO NA MASTER DOKLAD...
-                If Core.NETCore.Doklady.Prijate.Doklad.NaskladnitDoklad(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, iID, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.PouzeSkladove) = False Then Cancel = True
+                If Cancel = False AndAlso Core.NETCore.Doklady.Prijate.Doklad.NaskladnitDoklad(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, iID, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.PouzeSkladove) = False Then Cancel = True
                 If Cancel = False Then
                     If Core.Setting.SettingForProvozovnyStrediskaSklady.NabizetPrevodChybvDodavce Then
                         AX_Prijem_Polozky1.PrevodChybvDodavkach()
