@@ -192,6 +192,8 @@ Public Class Dodaky
                 Nacist()
                 RaiseEvent OdEdit()
             End If
+
+            frm.Dispose()
         Else
             MsgboxTranslated(LocalizedString("913"), MsgBoxStyle.Information) '"Nemáte oprávnění editovat doklady!"
         End If
@@ -233,12 +235,12 @@ Public Class Dodaky
 
                 cmd.ExecuteNonQuery()
 
-                MainForm.GetNew.RaiseProgress(Grd.Rows.Count, i + 1, LocalizedString("1315")) 'Mazani uctovani dokladu
+                MainForm.GetNew.RaiseProgress(Grd.Selected.Rows.Count, i + 1, LocalizedString("1315")) 'Mazani uctovani dokladu
                 ' Accounting and VAT are re-posted only after the delete and update have run, so
                 ' they are computed without the detached items. This happens once per selected
                 ' row.
                 Uctovani.PreuctovatDoklad(iIDDoklad)
-                MainForm.GetNew.RaiseProgress(Grd.Rows.Count, i + 1, LocalizedString("1316")) 'Mazani vat uctovani dokladu
+                MainForm.GetNew.RaiseProgress(Grd.Selected.Rows.Count, i + 1, LocalizedString("1316")) 'Mazani vat uctovani dokladu
                 Core.NETCore.Accounting.VAT.VATAccounting.PreuctovatDoklad(iIDDoklad)
             Next
 
