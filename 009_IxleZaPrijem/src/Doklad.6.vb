@@ -151,6 +151,7 @@ Partial Public Class Doklad
                 Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(916), MsgBoxStyle.Information, Nothing, "")
                 Me.DialogResult = Windows.Forms.DialogResult.Cancel
                 Me.Close()
+                Exit Try
             End If
 
             ' stavy tlacitek
@@ -377,7 +378,8 @@ Partial Public Class Doklad
             Core.NETCore.Doklady.UniversalController.Obsah(iID, False) = Core.NETCore.Doklady.UniversalController.Obsah(iID, False)
             Core.NETCore.Doklady.UniversalController.StavObsahu(iID, False) = Core.NETCore.Doklady.UniversalController.StavObsahu(iID, False)
 
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
 
