@@ -425,7 +425,7 @@ Partial Public Class Doklad
                 If Not Users.AccessRightManager.OveritOpravneni(242) Then Cancel = True
                 ' This level also requires that stocking-in of the document succeeds. A failed
                 ' stock-in refuses the lock.
-                If Not Doklady.Prijate.Doklad.NaskladnitDoklad(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Me.iID, Prijate.Enums.TypZobrazeniPolozek.Detail) Then Cancel = True
+                If Not Cancel AndAlso Not Doklady.Prijate.Doklad.NaskladnitDoklad(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Me.iID, Prijate.Enums.TypZobrazeniPolozek.Detail) Then Cancel = True
 
                 ' The transfer of errors into deliveries is offered only after the lock has gone
                 ' through and the setting is on.
@@ -550,6 +550,7 @@ Partial Public Class Doklad
         If frmPrirazeniPozici.ShowDialog = Windows.Forms.DialogResult.OK Then
 
         End If
+        frmPrirazeniPozici.Dispose()
     End Sub
 
     ''' <summary>
