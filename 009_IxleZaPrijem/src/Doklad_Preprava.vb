@@ -27,6 +27,8 @@ Public Class Doklad_Preprava
 
     Private Loaded As Boolean = False
 
+    Private UlozeniSelhalo As Boolean = False
+
 
     Private Sub Nacist()
         Dim prikaz As New SqlClient.SqlCommand
@@ -90,6 +92,7 @@ Public Class Doklad_Preprava
     End Sub
 
     Private Sub Ulozit()
+        UlozeniSelhalo = False
         Dim prikaz As New SqlClient.SqlCommand
         prikaz.Connection = Core.NETCore.Database.Connection
 
@@ -123,8 +126,9 @@ Public Class Doklad_Preprava
             prikaz.ExecuteNonQuery()
 
         Catch ex As Exception
-            ' The error is reported but not rethrown, so the dialog still closes after a failed
-            ' save.
+            ' The error is reported but not rethrown. The failure is recorded so that closing
+            ' is cancelled and the edits stay in the dialog.
+            UlozeniSelhalo = True
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             NETCore.Database.Close(prikaz)
@@ -137,6 +141,7 @@ Public Class Doklad_Preprava
         ' leave the record unchanged.
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             Ulozit()
+            If UlozeniSelhalo Then e.Cancel = True
         End If
     End Sub
 
