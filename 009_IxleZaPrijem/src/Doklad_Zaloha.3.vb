@@ -20,6 +20,7 @@ Partial Public Class Doklad_Zaloha
 
         Dim Cmd As New SqlClient.SqlCommand
         Dim DR As SqlClient.SqlDataReader = Nothing 'datova sada
+        Dim bNacteno As Boolean = False
 
         Try
             Cmd.Connection = Core.NETCore.Database.Connection
@@ -98,11 +99,12 @@ Partial Public Class Doklad_Zaloha
                 ' This uses the contact assigned from ID_Kontakt above, so it must follow that
                 ' assignment.
                 Me.Zaloha_DPHDoklady1.Nacist(iID, AX_Zakaznik1.IDKontakt)
+                bNacteno = True
             Else
                 Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(924), MsgBoxStyle.Information, Nothing, "")
                 Me.DialogResult = DialogResult.Cancel
-                ' Closing does not end this method. Execution continues into the finally block
-                ' and the loaders below.
+                ' Closing does not end this method. Execution continues into the finally block;
+                ' the loaders below are skipped.
                 Me.Close()
             End If
 
@@ -114,10 +116,10 @@ Partial Public Class Doklad_Zaloha
             Core.NETCore.Database.Close(DR, Cmd)
         End Try
 
-        ' This block runs even when no row was found or the header read threw. The currencies,
-        ' rate, flags and contact then keep whatever values they held before, and the loaders
-        ' below still run with this iID.
+        ' This block is skipped when no row was found or the header read threw, so the loaders
+        ' below never run with stale currencies, rate, flags or contact.
         Try
+            If Not bNacteno Then Exit Try
 
             Dph1.Nacist(iID, iID_Mena, iID_Mena_Cizi, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Zaloha)
             Dph2.Nacist(iID, iID_Mena, iID_Mena_Cizi, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Zaloha)
