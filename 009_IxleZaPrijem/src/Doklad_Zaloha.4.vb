@@ -55,9 +55,10 @@ Partial Public Class Doklad_Zaloha
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception
-            ' The error is reported here and not rethrown, so the caller carries on as if the
-            ' save had run.
+            ' The error is reported here and rethrown, so the caller does not carry on as if
+            ' the save had run.
             UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Throw
         Finally
             ' Runs whether or not the update succeeded, so the command is always released.
             Core.NETCore.Database.Close(cmd)
@@ -152,6 +153,7 @@ Partial Public Class Doklad_Zaloha
             ' The document is written before items are received into stock.
             Ulozit()
         Catch
+            Throw
         End Try
     End Sub
 
@@ -259,7 +261,11 @@ Partial Public Class Doklad_Zaloha
     Private Sub Frm_PrijatyDoklad_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.Closing
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() = True Then
-                Ulozit()
+                Try
+                    Ulozit()
+                Catch
+                    e.Cancel = True
+                End Try
             Else
                 e.Cancel = True
             End If
