@@ -282,7 +282,7 @@ Public Class Zalohy
 
         Try
 
-            ' Exceptions from any tool action end here without a message.
+            ' Exceptions from any tool action end here and are reported through the error handler.
             Select Case e.Tool.Key
                 Case "Add" : Add()
                 Case "Edit" : Edit()
@@ -294,7 +294,9 @@ Public Class Zalohy
                 Case "mnDoklad" : Doklady.Prijate.Doklad.GetNew.Open(Grd.Selected.Rows(0).Cells("ID_Zaloha").Value, CType(-1, Doklady.Prijate.Enums.OpenType))
             End Select
 
-        Catch
+        Catch ex As Exception
+
+            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
         End Try
 
