@@ -230,7 +230,7 @@ Public Class FS_Prejimka_CarKod
 
             TxtCiziKod.Text = MyMinicross.CiziKod & " - " & MyMinicross.CiziNazev
             ' The Tag holds the bare supplier code. Every later query matches Cizi_Kod against it
-            ' with LIKE, so % and _ in a code act as wildcards.
+            ' exactly.
             TxtCiziKod.Tag = MyMinicross.CiziKod
 
             ' An empty supplier code means the scan is not in the supplier cross table. Fields are
@@ -258,12 +258,12 @@ Public Class FS_Prejimka_CarKod
                     cmdMJ.CommandText = "SELECT     Sum(Mnozstvi_Prijem) as MJ " _
                                        & "FROM       DOKLADY_Polozky WITH (NOLOCK)" _
                                        & " WHERE      ID_Doklad=" & iIDDoklad _
-                                       & " AND            Cizi_Kod Like @CiziKod"
+                                       & " AND            Cizi_Kod = @CiziKod"
                 Case Doklady.Prijate.Enums.TypZobrazeniPolozek.DodaciList
                     cmdMJ.CommandText = "SELECT     Sum(Mnozstvi_Prijem) as MJ " _
                                       & "FROM       DOKLADY_Polozky WITH (NOLOCK)" _
                                       & " WHERE      ID_DodaciList=" & iIDDoklad _
-                                      & " AND            Cizi_Kod Like @CiziKod"
+                                      & " AND            Cizi_Kod = @CiziKod"
             End Select
             cmdMJ.Parameters.AddWithValue("@CiziKod", Trim(TxtCiziKod.Tag & ""))
 
@@ -306,7 +306,7 @@ Public Class FS_Prejimka_CarKod
                                 & "            DOKLADY_Polozky" _
                                 & "            ON DOKLADY_Polozky.ID=DOKLADY_Prejimka.ID_Polozka" _
                                 & " WHERE      DOKLADY_Prejimka.ID_Doklad=" & iIDDoklad _
-                                & " AND            DOKLADY_Polozky.Cizi_Kod Like @CiziKod"
+                                & " AND            DOKLADY_Polozky.Cizi_Kod = @CiziKod"
             cmd_2.Parameters.AddWithValue("@CiziKod", Trim(TxtCiziKod.Tag & ""))
             dtr_2 = cmd_2.ExecuteReader
 
@@ -366,6 +366,7 @@ Public Class FS_Prejimka_CarKod
     ''' an over-receipt there turns the difference positive.
     ''' </summary>
     Private Sub UpdateMnozstvi()
+        If Trim(TxtCiziKod.Tag & "") = "" Then Exit Sub
         Dim cmdMaster As New SqlCommand
         cmdMaster.Connection = Database.Connection
 
@@ -389,7 +390,7 @@ Public Class FS_Prejimka_CarKod
            "           DOKLADY_Polozky " & _
            "           ON DOKLADY_Polozky.ID=DOKLADY_Prejimka.ID_Polozka " & _
            "WHERE      DOKLADY_Prejimka.ID_Doklad=" & iIDDoklad & _
-           " AND            DOKLADY_Polozky.Cizi_Kod Like @CiziKod"
+           " AND            DOKLADY_Polozky.Cizi_Kod = @CiziKod"
             cmdMaster.Parameters.AddWithValue("@CiziKod", Trim(TxtCiziKod.Tag & ""))
             dtrMaster = cmdMaster.ExecuteReader
 
@@ -414,7 +415,7 @@ Public Class FS_Prejimka_CarKod
            "           DOKLADY_Polozky " & _
            "           ON DOKLADY_Polozky.ID=DOKLADY_Prejimka.ID_Polozka " & _
            "WHERE      DOKLADY_Prejimka.ID_Doklad=" & iIDDoklad & _
-           " AND            DOKLADY_Polozky.Cizi_Kod Like @CiziKod"
+           " AND            DOKLADY_Polozky.Cizi_Kod = @CiziKod"
             cmd.Parameters.AddWithValue("@CiziKod", Trim(TxtCiziKod.Tag & ""))
             dtr = cmd.ExecuteReader
 
@@ -422,7 +423,8 @@ Public Class FS_Prejimka_CarKod
             If dtr.Read Then
                 UpdateProtokol(CInt(dtr("ID")), Val(dtr("MJ_Dodano") & "") + nmMnozstviAdd.Value)
                 Prejimka.SaveDetails(CInt(dtr("ID")), nmMnozstviAdd.Value, Prejimka.TypUpravyPrejimky.Barcode)
-
+            Else
+                Exit Sub
             End If
 
 Ulozeno:
@@ -470,7 +472,7 @@ Ulozeno:
            "                    LEFT OUTER JOIN" & _
            "                     DOKLADY_Polozky ON DOKLADY_Prejimka.ID_Polozka = DOKLADY_Polozky.ID" & _
            " WHERE               DOKLADY_Prejimka.ID_Doklad=" & iIDDoklad _
-           & " AND DOKLADY_Polozky.Cizi_Kod Like @CiziKod"
+           & " AND DOKLADY_Polozky.Cizi_Kod = @CiziKod"
 
             cmd.CommandText = Sql
             cmd.Parameters.AddWithValue("@CiziKod", Trim(TxtCiziKod.Tag & ""))
@@ -479,9 +481,9 @@ Ulozeno:
             If dtr.Read = True Then
 
                 'Nejprve zjitime nastaveni stitku na sklad
-                If Produkty.Print.GetNastaveniSkladovyStitek(Produkty.Produkt.GetID(dtr("ID_Produkt"), iIDKontakt, True)).IDLabel > 0 Then
+                If Produkty.Print.GetNastaveniSkladovyStitek(Produkty.Produkt.GetID(Produkty.Produkt.IDSkupina(dtr("ID_Produkt")), iIDKontakt, True)).IDLabel > 0 Then
 
-                    NastaveniStitku = Produkty.Print.GetNastaveniSkladovyStitek(Produkty.Produkt.GetID(dtr("ID_Produkt"), iIDKontakt, True))
+                    NastaveniStitku = Produkty.Print.GetNastaveniSkladovyStitek(Produkty.Produkt.GetID(Produkty.Produkt.IDSkupina(dtr("ID_Produkt")), iIDKontakt, True))
                 Else
                     NastaveniStitku = Produkty.Print.GetDefaultNastaveniSkladovyStitek
                 End If
@@ -559,6 +561,7 @@ Ulozeno:
 
                     ObsahStitku.Umisteni = Printing.Labels.GetUmisteni(IDProdukt)
 
+                    ObsahStitku.KodCizi = dtr("Cizi_Kod") & ""
                     If Trim(ObsahStitku.KodCizi) = Trim(ObsahStitku.KodProduktu) Then
                         ObsahStitku.KodCizi = ""
                     End If
@@ -589,9 +592,11 @@ Ulozeno:
     Private Sub UpdateProtokol(ByVal ID As Integer, ByVal MJ As Double)
         ' Overwrites MJ_Dodano with the total passed in, e.g. 3 already delivered + 2 scanned = 5.
         Dim cmdU As New SqlClient.SqlCommand("UPDATE DOKLADY_Prejimka SET MJ_Dodano = " & Database.cSQLnum(MJ) & " WHERE ID=" & ID, Database.Connection)
-        cmdU.ExecuteNonQuery()
-
-        Database.Close(cmdU)
+        Try
+            cmdU.ExecuteNonQuery()
+        Finally
+            Database.Close(cmdU)
+        End Try
 
         ' Item results are refreshed only after the protocol row holds its new total.
         Doklady.Prijate.Prejimka.RefreshItemResults(ID)
