@@ -544,7 +544,7 @@ Public Class FS_Prijem_Prejimka
             NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
             Return -1
         Finally
-            NETCore.Database.Close(cmd)
+            NETCore.Database.Close(reader, cmd)
         End Try
     End Function
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
@@ -578,6 +578,7 @@ Public Class FS_Prijem_Prejimka
                 ' user's password again.
                 If NETCore.Users.UI.ConfirmPasswordDialog() = False Then Exit Sub
                 Core.NETCore.Doklady.Prijate.Prejimka.ResetItems(iIDDoklad)
+                Nacist()
             Case "SetOk"
                 If NETCore.Users.UI.ConfirmPasswordDialog() = False Then Exit Sub
                 ResetToOK()
@@ -603,6 +604,7 @@ Public Class FS_Prijem_Prejimka
         ' The line is deleted before its barcode history. The history is matched by ID_Polozka,
         ' which holds the receipt line's ID.
         For i = 0 To Grd.Selected.Rows.Count - 1
+            If Grd.Selected.Rows(i).Band.Index <> 0 Then Continue For
             DeletePrejimka(Grd.Selected.Rows(i).Cells("ID").Value)
             DeletePrejimkaBarCodeDetails(Grd.Selected.Rows(i).Cells("ID").Value)
         Next
@@ -641,6 +643,7 @@ Public Class FS_Prijem_Prejimka
     ''' </summary>
     Private Sub ResetToOK()
         For i = 0 To Grd.Selected.Rows.Count - 1
+            If Grd.Selected.Rows(i).Band.Index <> 0 Then Continue For
             ResetToOKUpdate(Grd.Selected.Rows(i).Cells("ID").Value)
         Next
         Nacist()
