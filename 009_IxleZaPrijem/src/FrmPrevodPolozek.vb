@@ -9,6 +9,7 @@ Imports Core
 Public Class FrmPrevodPolozek
     Dim iIDDoklad As Integer = -1
     Dim iIDDodavatel As Integer = -1
+    Dim bPrevedeno As Boolean = False
 
     Sub New(ByVal IDDoklad As Integer)
 
@@ -40,13 +41,16 @@ Public Class FrmPrevodPolozek
 
             Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(881), MsgBoxStyle.Information)
 
-            Me.Close()
             Exit Sub
         End If
 
         Nacist()
 
 
+    End Sub
+
+    Private Sub FrmPrevodPolozek_Load(sender As Object, e As EventArgs) Handles Me.Load
+        If iIDDodavatel < 1 Then Me.Close()
     End Sub
 
     Private Sub Nacist()
@@ -101,6 +105,11 @@ Public Class FrmPrevodPolozek
 
     Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles BtnOK.Click
         Prevest()
+        If Not bPrevedeno Then
+            Me.DialogResult = Windows.Forms.DialogResult.Abort
+            Me.Close()
+            Exit Sub
+        End If
         Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(882), MsgBoxStyle.Information)
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
@@ -129,34 +138,45 @@ Public Class FrmPrevodPolozek
             , NETCore.Database.Connection)
             Cmd.Parameters.AddWithValue("@IDDoklad", iIDDoklad)
 
+            Dim CmdPocet = New SqlCommand( _
+            "SELECT COUNT(*) FROM       DOKLADY_Polozky with (nolock) " & _
+            "WHERE      DOKLADY_Polozky.PrijmutoNaSklad=1 AND            ID_SkladKarta>0 AND            DOKLADY_Polozky.ID_Doklad=@IDDoklad" _
+            , NETCore.Database.Connection)
+            CmdPocet.Parameters.AddWithValue("@IDDoklad", iIDDoklad)
+            Dim iPocet As Integer = CInt(CmdPocet.ExecuteScalar)
+            NETCore.Database.Close(CmdPocet)
+
             Dim drTemp As SqlDataReader = Cmd.ExecuteReader
             Dim i As Integer = 0
-            While drTemp.Read
+            Try
+                While drTemp.Read
 
-                ' The card is looked up by the product of the same group for the document's
-                ' supplier, in the CboZdroj warehouse.
-                Dim iIDSkladKartaNew As Integer = NETCore.Warehouse.SkladoveKarty.Karta.GetID(NETCore.Produkty.Produkt.GetID( _
-                                                                                      NETCore.Produkty.Produkt.IDSkupina(CInt(drTemp("ID_Produkt"))), _
-                                                                                      Me.iIDDodavatel), CInt(CboZdroj.SelectedItem.DataValue))
-                Dim IDSkladNew As Integer = CInt(CboCil.SelectedItem.DataValue)
-                Dim dblMnozstvi As Double = NETCore.Database.cSysnum(drTemp("Mnozstvi_Prijem") & "")
+                    ' The card is looked up by the product of the same group for the document's
+                    ' supplier, in the CboZdroj warehouse.
+                    Dim iIDSkladKartaNew As Integer = NETCore.Warehouse.SkladoveKarty.Karta.GetID(NETCore.Produkty.Produkt.GetID( _
+                                                                                          NETCore.Produkty.Produkt.IDSkupina(CInt(drTemp("ID_Produkt"))), _
+                                                                                          Me.iIDDodavatel), CInt(CboZdroj.SelectedItem.DataValue))
+                    Dim IDSkladNew As Integer = CInt(CboCil.SelectedItem.DataValue)
+                    Dim dblMnozstvi As Double = NETCore.Database.cSysnum(drTemp("Mnozstvi_Prijem") & "")
 
-                ' The transfer's source is the warehouse of the item's own stock card, not the
-                ' warehouse chosen in CboZdroj.
-                Dim IDTrans As Integer = NETCore.Warehouse.Transfer.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo, _
-                                            NETCore.Warehouse.SkladoveKarty.Karta.IDSklad(Val(drTemp("ID_SkladKarta") & "")), _
-                                            IDSkladNew, "")
+                    ' The transfer's source is the warehouse of the item's own stock card, not the
+                    ' warehouse chosen in CboZdroj.
+                    Dim IDTrans As Integer = NETCore.Warehouse.Transfer.Create(CurrentConnection.mdCurrent.GetCurrentSessionInfo, _
+                                                NETCore.Warehouse.SkladoveKarty.Karta.IDSklad(Val(drTemp("ID_SkladKarta") & "")), _
+                                                IDSkladNew, "")
 
-                NETCore.Warehouse.Transfer.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDTrans, _
-                                              iIDSkladKartaNew, NETCore.Warehouse.SkladoveKarty.Karta.IDSklad(Val(drTemp("ID_SkladKarta") & "")), _
-                                              IDSkladNew, dblMnozstvi, "")
+                    NETCore.Warehouse.Transfer.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDTrans, _
+                                                  iIDSkladKartaNew, NETCore.Warehouse.SkladoveKarty.Karta.IDSklad(Val(drTemp("ID_SkladKarta") & "")), _
+                                                  IDSkladNew, dblMnozstvi, "")
 
-                NETCore.UserInterface.MainForm.GetNew.RaiseProgress(drTemp.RecordsAffected, i, Translator.LocalizedString(1145))
-                i += 1
+                    NETCore.UserInterface.MainForm.GetNew.RaiseProgress(iPocet, i, Translator.LocalizedString(1145))
+                    i += 1
 
-            End While
-
-            NETCore.Database.Close(drTemp, Cmd)
+                End While
+            Finally
+                NETCore.Database.Close(drTemp, Cmd)
+            End Try
+            bPrevedeno = True
 
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
