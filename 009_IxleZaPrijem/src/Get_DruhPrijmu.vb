@@ -39,6 +39,12 @@ Public Class Get_DruhPrijmu
 
         Dim ovol As Integer
 
+        If CboDruhPrijmu.SelectedItem Is Nothing Then
+            LblStatist.Text = "---"
+            LblPopis.Text = "---"
+            Exit Sub
+        End If
+
         Try
 
             Dim Cmd As New SqlCommand("SELECT Popis,Statistiky from DOKLADY_CIS_Druh_Prijmu with (nolock) where ID=@ID", Core.NETCore.Database.Connection)
