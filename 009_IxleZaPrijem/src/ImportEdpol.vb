@@ -142,7 +142,7 @@ Public Class ImportEdpol
 
         ' Encoding.Default is the machine's ANSI code page, so the file must be written in it for
         ' names to read correctly.
-        Dim MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(strpath, System.Text.Encoding.Default)
+        Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(strpath, System.Text.Encoding.Default)
         With MyReader
             .TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited
             .Delimiters = New String() {";"}
@@ -169,7 +169,7 @@ Public Class ImportEdpol
                 ' Only lines whose first field is "L" are items; all other lines after the header
                 ' are ignored. Field 1 is the code and field 2 the name.
                 If currentRow(0) = "L" Then
-                F.Items.Add(New PolozkaFaktury(-1, Trim(currentRow(1)), Trim(currentRow(2)), Trim(currentRow(5)).Replace(".", ","), Trim(currentRow(3)), ""))
+                F.Items.Add(New PolozkaFaktury(-1, Trim(currentRow(1)), Trim(currentRow(2)), Trim(currentRow(3)), Trim(currentRow(5)).Replace(".", ","), ""))
                 ' The dot is turned into a comma before CDbl because CDbl follows the current
                 ' culture, which here must use a comma as the decimal separator. For example,
                 ' "12.50" becomes "12,50", which is 12.5; with field 3 equal to 4, the total grows
@@ -186,7 +186,7 @@ Public Class ImportEdpol
 
         InvoicesFromFile.Add(F)
 
-            If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.Dodaci_list, iIDPartner, F.CisloFaktury) = True Then
+            If Core.NETCore.Doklady.Prijate.Doklad.Exist(Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, iIDPartner, F.CisloFaktury) = True Then
                 F.Exist = True
             Else
                 F.Exist = False
@@ -246,6 +246,7 @@ Public Class ImportEdpol
             ' the key stays unique.
             Ds.Relations.Add(Ds.Tables("Faktury").Columns("CisloFaktury"), Ds.Tables("FakturyItems").Columns("CisloFaktury"))
         End With
+        End Using
         grd.DataSource = Ds
 
 
