@@ -223,51 +223,54 @@ Public Class ImportGALLENEX
 
         Dim iCount As Integer = 0
 
-        MyReader.TextFieldType = FileIO.FieldType.Delimited
-        MyReader.Delimiters = New String() {";"}
+        Try
+            MyReader.TextFieldType = FileIO.FieldType.Delimited
+            MyReader.Delimiters = New String() {";"}
 
-        While Not MyReader.EndOfData
-            Try
+            While Not MyReader.EndOfData
+                Try
 
-                sItemsCurrentFields = MyReader.ReadFields()
-                ' Rows whose first field is "x", "i" or "#" are skipped. Every other row is read
-                ' as an item, with field 0 as the numeric item id, field 9 as the quantity and
-                ' field 12 as the unit price.
-                If sItemsCurrentFields(0) <> "x" And sItemsCurrentFields(0) <> "i" And sItemsCurrentFields(0) <> "#" Then
+                    sItemsCurrentFields = MyReader.ReadFields()
+                    ' Rows whose first field is "x", "i" or "#" are skipped. Every other row is read
+                    ' as an item, with field 0 as the numeric item id, field 9 as the quantity and
+                    ' field 12 as the unit price.
+                    If sItemsCurrentFields(0) <> "x" And sItemsCurrentFields(0) <> "i" And sItemsCurrentFields(0) <> "#" Then
 
-                    'položka se načitá vždy k hlavičce
-                    For Each Faktura As DeliveryNote In deliveryNotesFromFile
-                        ' Item rows are grouped into notes by field 4. A row matching an existing
-                        ' note is appended to it, so note numbers in the list stay unique.
-                        If Faktura.CisloDodacihoListu = sItemsCurrentFields(csvDeliveryNoteNumber) Then
-                            ' Tax rate and tax amount are always 0, and the currency is always
-                            ' "CZK" for file items.
-                            Faktura.Items.Add(New DeliveryNoteItem(CInt(sItemsCurrentFields(0)), sItemsCurrentFields(1), sItemsCurrentFields(2), CDbl(sItemsCurrentFields(csvQty)), 0, CDbl(sItemsCurrentFields(12)), 0, "CZK"))
-                            ' CenaCelkem is a String, so this adds numerically and stores the
-                            ' result back as text. The total uses the quantity after CInt
-                            ' rounding, while the item keeps the CDbl value. For example, 3 pieces
-                            ' at 12.50 add 37.50 to the header.
-                            Faktura.CenaCelkem += CInt(sItemsCurrentFields(9)) * CDbl(sItemsCurrentFields(12))
-                            bExists = True
+                        'položka se načitá vždy k hlavičce
+                        For Each Faktura As DeliveryNote In deliveryNotesFromFile
+                            ' Item rows are grouped into notes by field 4. A row matching an existing
+                            ' note is appended to it, so note numbers in the list stay unique.
+                            If Faktura.CisloDodacihoListu = sItemsCurrentFields(csvDeliveryNoteNumber) Then
+                                ' Tax rate and tax amount are always 0, and the currency is always
+                                ' "CZK" for file items.
+                                Faktura.Items.Add(New DeliveryNoteItem(CInt(sItemsCurrentFields(0)), sItemsCurrentFields(1), sItemsCurrentFields(2), CDbl(sItemsCurrentFields(csvQty)), 0, CDbl(sItemsCurrentFields(12)), 0, "CZK"))
+                                ' CenaCelkem is a String, so this adds numerically and stores the
+                                ' result back as text. The total uses the same CDbl quantity as the
+                                ' item. For example, 3 pieces at 12.50 add 37.50 to the header.
+                                Faktura.CenaCelkem += CDbl(sItemsCurrentFields(csvQty)) * CDbl(sItemsCurrentFields(12))
+                                bExists = True
+                            End If
+                        Next
+
+                        If Not bExists Then 'nenašel se, nový
+                            ' A new header takes its id from field 0 of its first item row. Its date
+                            ' is the moment of import, not a value from the file, and its total starts
+                            ' at "0".
+                            itemCurrent = New DeliveryNote(sItemsCurrentFields(csvItemType), sItemsCurrentFields(csvDeliveryNoteNumber), CStr(0), CStr(Now))
+                            itemCurrent.Items.Add(New DeliveryNoteItem(CInt(sItemsCurrentFields(0)), sItemsCurrentFields(1), sItemsCurrentFields(2), CDbl(sItemsCurrentFields(csvQty)), 0, CDbl(sItemsCurrentFields(12)), 0, "CZK"))
+                            itemCurrent.CenaCelkem += CDbl(sItemsCurrentFields(csvQty)) * CDbl(sItemsCurrentFields(12))
+                            deliveryNotesFromFile.Add(itemCurrent)
                         End If
-                    Next
+                        bExists = False
 
-                    If Not bExists Then 'nenašel se, nový
-                        ' A new header takes its id from field 0 of its first item row. Its date
-                        ' is the moment of import, not a value from the file, and its total starts
-                        ' at "0".
-                        itemCurrent = New DeliveryNote(sItemsCurrentFields(csvItemType), sItemsCurrentFields(csvDeliveryNoteNumber), CStr(0), CStr(Now))
-                        itemCurrent.Items.Add(New DeliveryNoteItem(CInt(sItemsCurrentFields(0)), sItemsCurrentFields(1), sItemsCurrentFields(2), CDbl(sItemsCurrentFields(csvQty)), 0, CDbl(sItemsCurrentFields(12)), 0, "CZK"))
-                        itemCurrent.CenaCelkem += CInt(sItemsCurrentFields(9)) * CDbl(sItemsCurrentFields(12))
-                        deliveryNotesFromFile.Add(itemCurrent)
                     End If
-                    bExists = False
-
-                End If
-            Catch ex As FileIO.MalformedLineException
-                Ixleza.Controls.UI.MsgboxTranslated("Chyba nacitani csv souboru ", MsgBoxStyle.OkOnly, Nothing, "")
-            End Try
-        End While
+                Catch ex As FileIO.MalformedLineException
+                    Ixleza.Controls.UI.MsgboxTranslated("Chyba nacitani csv souboru ", MsgBoxStyle.OkOnly, Nothing, "")
+                End Try
+            End While
+        Finally
+            MyReader.Close()
+        End Try
 
         ' Naplneni priznaku existence dodaciho listu v systemu
         For Each item As DeliveryNote In deliveryNotesFromFile
