@@ -182,10 +182,10 @@ Public Class ImportGALLENEXFaktura
         Call NETCore.UserInterface.MainForm.GetNew.RaiseProgress(100, 25, "Načítání hlaviček faktur: ")
 
         ' The invoice number is the file name without its folder and without ".csv", e.g.
-        ' C:\data\F123.csv gives "F123". Replace is case-sensitive, so a ".CSV" ending stays in
-        ' the number.
-        Dim FakturaId As String = strFilePath.Substring(strFilePath.LastIndexOf("\") + 1).Replace(".csv", "")
-        Dim MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(strFilePath,
+        ' C:\data\F123.csv gives "F123". Replace ignores case, so a ".CSV" ending is removed
+        ' as well.
+        Dim FakturaId As String = Microsoft.VisualBasic.Strings.Replace(strFilePath.Substring(strFilePath.LastIndexOf("\") + 1), ".csv", "", 1, -1, CompareMethod.Text)
+        Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(strFilePath,
                                                               System.Text.Encoding.UTF8)
         MyReader.TextFieldType = FileIO.FieldType.Delimited
         MyReader.Delimiters = New String() {";"}
@@ -202,28 +202,27 @@ Public Class ImportGALLENEXFaktura
                 currentRow = MyReader.ReadFields()
 
                 ' Only fields 2 (code), 3 (name), 5 (quantity) and 7 (unit price) are used. A row
-                ' with fewer than eight fields throws IndexOutOfRangeException, which this Catch
-                ' does not handle.
+                ' with fewer than eight fields throws IndexOutOfRangeException, which the Catch
+                ' below reports and skips like a malformed line.
                 currentInvoice.Items.Add(New PolozkaFaktury(-1, currentRow(2), currentRow(3), currentRow(5), currentRow(7), ""))
                 ' CenaCelkem is a String, so each step parses it, adds, and stores text again. The
-                ' quantity goes through CInt here, which rounds half to even: a quantity of 2.5
-                ' counts as 2 in the total, while the item keeps 2.5.
-                currentInvoice.CenaCelkem += CInt(currentRow(5)) * currentRow(7)
+                ' quantity goes through CDbl here, the same as the item keeps it.
+                currentInvoice.CenaCelkem += CDbl(currentRow(5)) * currentRow(7)
 
-            Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
+            Catch ex As Exception When TypeOf ex Is Microsoft.VisualBasic.FileIO.MalformedLineException OrElse TypeOf ex Is IndexOutOfRangeException
                 ' A malformed line only shows a message and is skipped; reading goes on with the
                 ' next line.
                 Ixleza.Controls.UI.MsgboxTranslated("Chyba nacitani csv souboru ", MsgBoxStyle.OkOnly, Nothing, "")
 
             End Try
         Loop
+        End Using
         InvoicesFromFile.Add(currentInvoice)
 
 
-        ' This check, used for the strike-through, asks about the received delivery note kind.
-        ' Import checks the received invoice kind again, so a row that is not struck through can
-        ' still be reported as existing.
-        If NETCore.Doklady.Prijate.Doklad.Exist(NETCore.Doklady.Vydane.Enums.Druhy.DodaciListPrijaty, iIDPartner, currentInvoice.CisloFaktury) Then
+        ' This check, used for the strike-through, asks about the received invoice kind, the
+        ' same kind that Import checks again.
+        If NETCore.Doklady.Prijate.Doklad.Exist(NETCore.Doklady.Vydane.Enums.Druhy.FakturaPrijata, iIDPartner, currentInvoice.CisloFaktury) Then
             currentInvoice.Exist = True
         Else
             currentInvoice.Exist = False
