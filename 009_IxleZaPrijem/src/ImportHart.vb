@@ -187,28 +187,31 @@ Public Class ImportHart
                 LineWords = MyReader.ReadFields()
                 If Me.chkJeDobropis.Checked Then
                     ' Credit note: quantity and price are each negated on the item. The header
-                    ' total is qty × price × -1, e.g. 2 × 10.50 gives -21.00. CInt rounds the
-                    ' quantity for the total only, e.g. 2.5 becomes 2, while the item keeps 2.5.
+                    ' total is qty × price × -1, e.g. 2 × 10.50 gives -21.00. The total uses the
+                    ' same quantity as the item, e.g. 2.5.
                     InvoiceData.Items.Add(New PolozkaFaktury(-1, LineWords(0), LineWords(1), LineWords(3) * -1, LineWords(5) * -1, LineWords(7)))
-                    InvoiceData.CenaCelkem = CDbl(InvoiceData.CenaCelkem) + CInt(LineWords(3)) * LineWords(5) * -1
+                    InvoiceData.CenaCelkem = CDbl(InvoiceData.CenaCelkem) + CDbl(LineWords(3)) * LineWords(5) * -1
                 Else
                     InvoiceData.Items.Add(New PolozkaFaktury(-1, LineWords(0), LineWords(1), LineWords(3), LineWords(5), LineWords(7)))
-                    InvoiceData.CenaCelkem = CDbl(InvoiceData.CenaCelkem) + CInt(LineWords(3)) * LineWords(5)
+                    InvoiceData.CenaCelkem = CDbl(InvoiceData.CenaCelkem) + CDbl(LineWords(3)) * LineWords(5)
 
                 End If
 
 
-            Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
+            Catch ex As Exception
                 Ixleza.Controls.UI.MsgboxTranslated("Chyba nacitani csv souboru ", MsgBoxStyle.OkOnly, Nothing, "")
+                MyReader.Close()
+                Exit Sub
             End Try
         End While
+        MyReader.Close()
         ' The invoice is added even when no data rows were read. It then has no items and a total
         ' of 0.
         InvoicesFromFile.Add(InvoiceData)
 
         ' An invoice already present for this partner is marked Exist. Its row starts unselected
         ' and is disabled in grd_InitializeRow.
-        If Core.NETCore.Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.Faktura, Me.iIDPartner, InvoiceData.CisloFaktury) Then
+        If Core.NETCore.Doklady.Prijate.Doklad.Exist(If(CDbl(InvoiceData.CenaCelkem) > 0, Doklady.Vydane.Enums.Druhy.FaPrijata, Doklady.Vydane.Enums.Druhy.ZalohovaFaktura), Me.iIDPartner, InvoiceData.CisloFaktury) Then
             InvoiceData.Exist = True
         Else
             InvoiceData.Exist = False
@@ -428,7 +431,7 @@ Public Class ImportHart
                 If iIDPartner > -1 Then
                     ' Existence is checked again at import time, so a document created since
                     ' loading is not duplicated.
-                    If Not Core.NETCore.Doklady.Prijate.Doklad.Exist(Doklady.Vydane.Enums.Druhy.FaPrijata, Me.iIDPartner, doklad.CisloFaktury) Then
+                    If Not Core.NETCore.Doklady.Prijate.Doklad.Exist(druh, Me.iIDPartner, doklad.CisloFaktury) Then
                         Me.txtResult.AppendText("Nalezena vazba na dodavatele : " & Partner.Nazev(Me.iIDPartner) & ControlChars.CrLf)
 
 
