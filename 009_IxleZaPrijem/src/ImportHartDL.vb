@@ -325,6 +325,7 @@ Public Class ImportHartDL
         Dim textFieldParser = New Microsoft.VisualBasic.FileIO.TextFieldParser(dataFilePath, System.Text.Encoding.UTF8)
 
         Dim NewDeliveryNote As DeliveryNote
+        Try
         textFieldParser.TextFieldType = FileIO.FieldType.Delimited
         textFieldParser.Delimiters = New String() {"" & vbTab & ""}
 
@@ -351,14 +352,20 @@ Public Class ImportHartDL
                  PriceTax:=0, _
                  Currency:=rowData(7)))
                 ' The running total is kept as text and parsed back with CDbl on every line, so it
-                ' follows the current culture's decimal separator. The quantity goes through CInt
-                ' here while the item keeps the Double: quantity 3 at price 12.50 adds 37.50.
-                NewDeliveryNote.CenaCelkem = CDbl(NewDeliveryNote.CenaCelkem) + CInt(rowData(3)) * CDbl(rowData(5))
+                ' follows the current culture's decimal separator. The quantity is read as a Double,
+                ' the same as the item keeps: quantity 2.5 at price 12.50 adds 31.25.
+                NewDeliveryNote.CenaCelkem = CDbl(NewDeliveryNote.CenaCelkem) + CDbl(rowData(3)) * CDbl(rowData(5))
                 itemId = itemId + 1
             Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                 Ixleza.Controls.UI.MsgboxTranslated("Chyba nacitani csv souboru ", MsgBoxStyle.OkOnly, Nothing, "")
             End Try
         Loop
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Exit Sub
+        Finally
+            textFieldParser.Close()
+        End Try
 
         'pridani dokladu
         deliveryNotesFromFile.Add(NewDeliveryNote)
