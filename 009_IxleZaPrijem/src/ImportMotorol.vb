@@ -171,7 +171,7 @@ Public Class ImportMotorol
 
 
         ' Only ReadLine is used, so lines come back raw and no field delimiters apply.
-        Dim reader As New Microsoft.VisualBasic.FileIO.TextFieldParser(FileName, System.Text.Encoding.UTF8)
+        Using reader As New Microsoft.VisualBasic.FileIO.TextFieldParser(FileName, System.Text.Encoding.UTF8)
 
 
         Dim Currency As String
@@ -218,14 +218,17 @@ Public Class ImportMotorol
                     ' Fixed-width columns: code at 4-43, name at 44-103, quantity at 104-113, unit
                     ' price at 119-128, and currency from 129 to the end. Characters 114-118 are
                     ' not read. A line shorter than 129 characters throws
-                    ' ArgumentOutOfRangeException, which the MalformedLineException handler does
-                    ' not catch.
+                    ' ArgumentOutOfRangeException, which is reported and the line skipped.
                     Invoice.Items.Add(New PolozkaFaktury(-1, Line.Substring(4, 40).Trim(), Line.Substring(44, 60).Trim(), CDbl(Line.Substring(104, 10).Trim()) * -1, CDbl(Line.Substring(119, 10).Trim()), Line.Substring(129).Trim()))
                 Else
                     Invoice.Items.Add(New PolozkaFaktury(-1, Line.Substring(4, 40).Trim(), Line.Substring(44, 60).Trim(), CDbl(Line.Substring(104, 10).Trim()), CDbl(Line.Substring(119, 10).Trim()), Line.Substring(129).Trim()))
                 End If
 
             Catch ex As FileIO.MalformedLineException
+
+                Ixleza.Controls.UI.MsgboxTranslated("Chyba nacitani csv souboru ", MsgBoxStyle.OkOnly, Nothing, "")
+
+            Catch ex As ArgumentOutOfRangeException
 
                 Ixleza.Controls.UI.MsgboxTranslated("Chyba nacitani csv souboru ", MsgBoxStyle.OkOnly, Nothing, "")
 
@@ -309,6 +312,7 @@ Public Class ImportMotorol
 
         Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress(100, 100, "Faktury načteny.")
 
+        End Using
     End Sub
     ''' <summary>
     ''' A cancelled dialog keeps the previous path, so that file is read again. A path typed into
