@@ -80,9 +80,11 @@ Public Class ImportObjednavek
 
 
          Dim myReader As SqlDataReader
+         Dim bZruseno As Boolean = False
          cmdQuery = New SqlCommand(sSQL, Database.Connection)
          myReader = cmdQuery.ExecuteReader
 
+         Try
          While myReader.Read
 
             iPocet_Akt += 1
@@ -92,9 +94,10 @@ Public Class ImportObjednavek
             UserInterface.MainForm.GetNew.RaiseProgress(iPocet, iPocet_Akt, Translator.LocalizedString(1273), bCancel, True)
 
             ' Lines updated before the cancel keep their added quantities. The remaining lines
-            ' stay at the reset values. Closing the orders below still runs.
+            ' stay at the reset values. Closing the orders below is skipped.
             If bCancel = True Then
                Call Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(892), MsgBoxStyle.Information, Nothing, "")
+               bZruseno = True
                Exit While
             End If
 
@@ -109,13 +112,15 @@ Public Class ImportObjednavek
                                                          CInt(myReader("ID_Produkt")), _
                                                          dCelkem)
          End While
+         Finally
          Database.Close(myReader, cmdQuery)
+         End Try
 
          UserInterface.MainForm.GetNew.RaiseProgress()
 
          ' Closed orders drop out of the list the next time it loads, because NacistObjednavky
          ' only shows orders that are not marked Je_Vyrizeno.
-         If chkUzavritObjednavky.Checked = True Then
+         If chkUzavritObjednavky.Checked = True AndAlso Not bZruseno Then
             Call UzavritObjednavky()
          End If
 
@@ -142,7 +147,7 @@ Public Class ImportObjednavek
             ' Open quantity of one order line is its quantity plus all linked quantities minus the
             ' deducted quantity. For example, 10 + 2 - 3 = 9. The results of all ticked orders are
             ' summed.
-            cmdQuery = New SqlCommand("SELECT     isnull(OBJEDNAVKY_Polozky.Mnozstvi,0) + isnull(OBJEDNAVKY_Polozky_Vazby.Mnozstvi,0) - isnull(OBJEDNAVKY_Polozky.Mnozstvi_Odecet,0) as Mnozstvi" & _
+            cmdQuery = New SqlCommand("SELECT     Sum(isnull(OBJEDNAVKY_Polozky.Mnozstvi,0) + isnull(OBJEDNAVKY_Polozky_Vazby.Mnozstvi,0) - isnull(OBJEDNAVKY_Polozky.Mnozstvi_Odecet,0)) as Mnozstvi" & _
                                       " FROM       OBJEDNAVKY_Polozky with (nolock)" & _
                                                     "              LEFT OUTER JOIN" & _
                                                 "            (SELECT ID_Polozka,Sum(Mnozstvi) as Mnozstvi FROM OBJEDNAVKY_Polozky_Vazby  with (nolock) GROUP BY ID_Polozka) OBJEDNAVKY_Polozky_Vazby ON OBJEDNAVKY_Polozky.ID = OBJEDNAVKY_Polozky_Vazby.ID_Polozka" & _
