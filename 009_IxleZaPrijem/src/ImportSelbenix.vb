@@ -146,7 +146,8 @@ Public Class ImportSelbenix
         Dim filename As String = (TxtFilePath.Text)
 
         Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress(100, 25, "Načítání hlaviček faktur: ")
-        With New Microsoft.VisualBasic.FileIO.TextFieldParser(filename, System.Text.Encoding.Default)
+        Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(filename, System.Text.Encoding.Default)
+        With parser
             .TextFieldType = FileIO.FieldType.Delimited
             .Delimiters = New String() {";"}
             .ReadLine() 'HLAVICKA
@@ -165,7 +166,7 @@ Public Class ImportSelbenix
                         ' culture, so "12.50" becomes "12,50" to parse as 12.5 where a comma is
                         ' the decimal separator.
                         faktura.Items.Add(New ImportSelbenix.PolozkaFaktury(-1, Trim(temp(1)), Trim(temp(2)), CDbl((Trim(temp(5))).Replace(".", ",")), Trim(temp(3)), ""))
-                        faktura.CenaCelkem += CInt((Trim(temp(5))).Replace(".", ",")) * Trim(temp(3))
+                        faktura.CenaCelkem += CDbl((Trim(temp(5))).Replace(".", ",")) * Trim(temp(3))
                     End If
                 Catch ex As FileIO.MalformedLineException
                     Ixleza.Controls.UI.MsgboxTranslated("Chyba nacitani txt souboru ")
@@ -183,6 +184,7 @@ Public Class ImportSelbenix
             End If
 
         End With
+        End Using
 
         Dim ds As New DataSet("data")
 
