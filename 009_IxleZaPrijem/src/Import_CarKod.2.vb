@@ -98,8 +98,7 @@ Partial Public Class Import_CarKod
         ' the barcode for the next scan.
         If Asc(e.KeyChar) = 13 Then
             If iIDSkupina > 0 Then
-                Ulozit()
-                ClearFields()
+                If Ulozit() Then ClearFields()
             Else
                 MsgboxTranslated(Translator.LocalizedString(849), vbInformation)
             End If
@@ -134,8 +133,7 @@ Partial Public Class Import_CarKod
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         If iIDSkupina > 0 Then
-            Ulozit()
-            ClearFields()
+            If Ulozit() Then ClearFields()
         Else
             MsgboxTranslated(Translator.LocalizedString(850), vbInformation)
         End If

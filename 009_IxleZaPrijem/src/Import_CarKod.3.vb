@@ -18,9 +18,9 @@ Partial Public Class Import_CarKod
 
    ''' <summary>
    ''' Saves one scanned line under a new item ID, then records its reservation info. Errors go to
-   ''' the shared handler and are not rethrown, so the caller cannot tell whether the save worked.
+   ''' the shared handler and give False, so the caller can tell that the save failed.
    ''' </summary>
-   Private Sub Ulozit()
+   Private Function Ulozit() As Boolean
 
       Try
 
@@ -138,13 +138,15 @@ Partial Public Class Import_CarKod
          ' This runs only after the UPDATE succeeds, because any exception above skips it. It uses
          ' the same item ID.
          NETCore.Doklady.Prijate.Doklad.ItemReservationInfoSave(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, iIDDoklad, vIDPolozky, iIDSkupina)
+         Return True
 
       Catch ex As Exception
          NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
+         Return False
       End Try
 
 
-   End Sub
+   End Function
 
 
 #End Region
