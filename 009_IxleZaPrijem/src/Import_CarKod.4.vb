@@ -84,7 +84,7 @@ Partial Public Class Import_CarKod
             Prepocet_DPH()
 
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
 
