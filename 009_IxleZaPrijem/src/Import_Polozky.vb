@@ -422,11 +422,10 @@ Public Class Import_Polozky
 
                 If Me.optSlevaProcenta.Checked Then
                     dSlevaProc = cSysnum(Strings.Replace(CtlDataSource1.Data(cbo_SlevaProcenta.SelectedItem.DisplayText) & "", """", ""))
-                    ' dSlevaCastec1 here is the unit price after the discount, not the discount
-                    ' itself: 200 at 10 % gives 200 - 20 = 180. dSlevaCastec2 then divides that by
-                    ' the quantity, e.g. 180 / 4 = 45.
-                    dSlevaCastec1 = dNakupMJVal - (dNakupMJVal / 100 * dSlevaProc)
-                    dSlevaCastec2 = dSlevaCastec1 / dPocet
+                    ' dSlevaCastec1 here is the per-unit discount: 200 at 10 % gives 20.
+                    ' dSlevaCastec2 then multiplies that by the quantity, e.g. 20 * 4 = 80.
+                    dSlevaCastec1 = dNakupMJVal / 100 * dSlevaProc
+                    dSlevaCastec2 = dSlevaCastec1 * dPocet
 
                 ElseIf Me.OptSlevaCastka.Checked Then
                     dSlevaCastec2 = cSysnum(Strings.Replace(CtlDataSource1.Data(cbo_SlevaCastkaCelkemCizi.SelectedItem.DisplayText) & "", """", ""))
@@ -522,6 +521,10 @@ Public Class Import_Polozky
             ' Any exception ends the whole import; rows already passed to CreateItem are not
             ' undone here.
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         Finally
 
         End Try
