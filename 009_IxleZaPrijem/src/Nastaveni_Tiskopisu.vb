@@ -4,6 +4,7 @@ Public Class Nastaveni_Tiskopisu
 
     Public Sub New(ByVal Stitek As Core.NETCore.Produkty.Print.NastaveniSkladovyStitek)
         InitializeComponent()
+        iNastaveni = Stitek
         ' The template list and the checkbox start from the settings passed in.
         Call Core.Printing.UI.GetList_AvailableDocs(202, Me.cboTiskopis, Stitek.IDLabel, False, True)
 
