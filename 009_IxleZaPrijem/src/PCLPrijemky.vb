@@ -20,12 +20,13 @@ Public Class PCLPrijemky
     ''' Returns True only when the receipt form closes with OK.
     ''' </summary>
     Public Function Open(ByVal ID As Integer) As Boolean Implements Core.NETCore.Warehouse.IxlezaInterface_Prijemky.Open
-        Dim frm As New Prijemka(ID, False)
+        Using frm As New Prijemka(ID, False)
         If frm.ShowDialog = DialogResult.OK Then
             Return True
         Else
             Return False
         End If
+        End Using
     End Function
 
     ''' <summary>
@@ -33,35 +34,38 @@ Public Class PCLPrijemky
     ''' -1.
     ''' </summary>
     Public Function Get_DruhPrijmu(Optional SelectedID As Integer = -1) As Integer Implements Core.NETCore.Warehouse.IxlezaInterface_Prijemky.Get_DruhPrijmu
-        Dim frm As New Get_DruhPrijmu
+        Using frm As New Get_DruhPrijmu
         If frm.ShowDialog = DialogResult.OK Then
             Return CInt(frm.CboDruhPrijmu.SelectedItem.DataValue)
         Else
             Return -1
         End If
+        End Using
     End Function
 
     ''' <summary>
     ''' Opens the quick-add form for one product. Returns True only on OK.
     ''' </summary>
     Public Function FastInventaryAdd(ByVal IDProdukt As Integer) As Boolean Implements Core.NETCore.Warehouse.IxlezaInterface_Prijemky.FastInventaryAdd
-        Dim frm As New frmFastAdd(IDProdukt)
+        Using frm As New frmFastAdd(IDProdukt)
         If frm.ShowDialog = DialogResult.OK Then
             Return True
         Else
             Return False
         End If
+        End Using
     End Function
 
     ''' <summary>
     ''' Opens the quick-add form for a product group and supplier. Returns True only on OK.
     ''' </summary>
     Public Function FastInventaryAdd(ByVal IDSkupina As Integer, ByVal IDDodavatel As Integer) As Boolean Implements Core.NETCore.Warehouse.IxlezaInterface_Prijemky.FastInventaryAdd
-        Dim frm As New frmFastAdd(IDSkupina, IDDodavatel)
+        Using frm As New frmFastAdd(IDSkupina, IDDodavatel)
         If frm.ShowDialog = DialogResult.OK Then
             Return True
         Else
             Return False
         End If
+        End Using
     End Function
 End Class
