@@ -46,6 +46,7 @@ Partial Public Class Polozka_Majetek
         If frmZaruka.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Set_Zaruka()
         End If
+        frmZaruka.Dispose()
     End Sub
     Private Sub Set_Zaruka()
         Dim SQLcmd = New SqlClient.SqlCommand
@@ -65,7 +66,7 @@ Partial Public Class Polozka_Majetek
                 ' DateSerial normalises overflowing parts. A base month of 11 plus 3 warranty
                 ' months gives month 14, which becomes February of the next year. The base is the
                 ' server date, not the local clock.
-                txeZakukaDo.Text = Format(DateSerial(CInt(Cas.Year + Val(Data.Item("Zaruka_Roky") & "")), CInt(Cas.Month + Val(Data.Item("Zaruka_Mesice") & "")), CInt(Cas.Day + Val(Data.Item("Zaruka_Roky") & ""))), "dd.MM.yyyy")
+                txeZakukaDo.Text = Format(DateSerial(CInt(Cas.Year + Val(Data.Item("Zaruka_Roky") & "")), CInt(Cas.Month + Val(Data.Item("Zaruka_Mesice") & "")), CInt(Cas.Day + Val(Data.Item("Zaruka_Dny") & ""))), "dd.MM.yyyy")
             End If
 
         Catch ex As Exception
@@ -241,7 +242,7 @@ Partial Public Class Polozka_Majetek
             nm_Cena_MJ_PoSleve.Value = nm_Cena_MJ.Value - ((nm_Cena_MJ.Value / 100) * nm_Sleva_Procenta.Value)
             nm_Cena_PoSleve.Value = nm_Cena_Celkem.Value - ((nm_Cena_Celkem.Value / 100) * nm_Sleva_Procenta.Value)
             nm_Sleva_Castka.Value = nm_Cena_Celkem.Value - nm_Cena_PoSleve.Value
-            If iDivide = False Then
+            If iDivide = True Then
                 nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value * iKurz
                 nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value * iKurz
                 nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value * iKurz
