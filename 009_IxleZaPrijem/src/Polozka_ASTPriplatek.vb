@@ -36,6 +36,7 @@ Public Class Polozka_ASTPriplatek
     Private iJeDobropis As Boolean = False
     Private iDivide As Boolean = False
     Private iPrijatoNaSklad As Boolean = False
+    Private iUlozeno As Boolean = False
 #End Region
 
     Public Sub New(ByVal ID As Integer, ByVal IDDoklad As Integer, ByVal Kurz As Double, ByVal IDMena As Integer, ByVal IDMenaCizi As Integer, ByVal IDKontakt As Integer, ByVal AddNewMode As Boolean, ByVal JeZahranicni As Boolean, ByVal JeBezDPH As Boolean, ByVal Material As Boolean, ByVal JeDobropis As Boolean, ByVal TypZobrazeni As Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek, ByVal IsReadOnly As Boolean, ByVal IsReadOnlyMSg As String, ByVal ExRateDivide As Boolean)
@@ -240,6 +241,8 @@ Public Class Polozka_ASTPriplatek
 
         Try
 
+            iUlozeno = False
+
             Dim MySQLTxt As String
 
             MySQLTxt = "UPDATE DOKLADY_Polozky SET "
@@ -318,22 +321,22 @@ Public Class Polozka_ASTPriplatek
                 MySQLTxt = MySQLTxt & "Cena_MJ_Pult=" & cSQLnum(0.0) & ", "
 
 
-                MySQLTxt = MySQLTxt & "Cena_MJ=" & cSQLnum(Math.Abs(nm_Cena_MJ.Value) * (-1), 2) & ", "
+                MySQLTxt = MySQLTxt & "Cena_MJ=" & cSQLnum(Math.Abs(nm_Cena_MJ.Value) * (-1), NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 MySQLTxt = MySQLTxt & "Cena_MJ_Cizi=" & cSQLnum(Math.Abs(nm_Cena_MJ_Cizi.Value) * (-1)) & ", "
-                MySQLTxt = MySQLTxt & "Cena_Celkem=" & cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * (-1), 2) & ", "
+                MySQLTxt = MySQLTxt & "Cena_Celkem=" & cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * (-1), NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 MySQLTxt = MySQLTxt & "Cena_Celkem_Cizi=" & cSQLnum(Math.Abs(nm_Cena_Celkem_Cizi.Value) * (-1)) & ", "
 
                 MySQLTxt = MySQLTxt & "Sleva_Procenta=" & "0.0" & ", "
                 MySQLTxt = MySQLTxt & "Sleva_Castka=" & "0.0" & ", "
                 MySQLTxt = MySQLTxt & "Sleva_Castka_Cizi=0.0" & ", "
 
-                MySQLTxt = MySQLTxt & "Cena_MJ_PoSleve=" & cSQLnum(Math.Abs(nm_Cena_MJ.Value) * (-1), 2) & ", "
+                MySQLTxt = MySQLTxt & "Cena_MJ_PoSleve=" & cSQLnum(Math.Abs(nm_Cena_MJ.Value) * (-1), NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 MySQLTxt = MySQLTxt & "Cena_MJ_PoSleve_Cizi=" & cSQLnum(Math.Abs(nm_Cena_MJ_Cizi.Value) * (-1)) & ", "
-                MySQLTxt = MySQLTxt & "Cena_Celkem_PoSleve=" & cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * (-1), 2) & ", "
+                MySQLTxt = MySQLTxt & "Cena_Celkem_PoSleve=" & cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * (-1), NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 MySQLTxt = MySQLTxt & "Cena_Celkem_PoSleve_Cizi=" & cSQLnum(Math.Abs(nm_Cena_Celkem_Cizi.Value) * (-1)) & ", "
 
-                MySQLTxt = MySQLTxt & "Cena_MJ_DPH=" & cSQLnum(Math.Abs((nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) / nmeMnozstvi.Value) * (-1), 2) & ", "
-                MySQLTxt = MySQLTxt & "Cena_Celkem_DPH=" & cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) * (-1), 2) & ", "
+                MySQLTxt = MySQLTxt & "Cena_MJ_DPH=" & cSQLnum(Math.Abs((nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) / nmeMnozstvi.Value) * (-1), NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
+                MySQLTxt = MySQLTxt & "Cena_Celkem_DPH=" & cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) * (-1), NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 MySQLTxt = MySQLTxt & "Cena_Celkem_DPH_Cizi=" & cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH_Cizi.Value - nm_Cena_Celkem_Cizi.Value) * (-1)) & ", "
 
                 MySQLTxt = MySQLTxt & "Cena_Naklady=0.0" & ", "
@@ -367,13 +370,17 @@ Public Class Polozka_ASTPriplatek
             MySQLcmd.Parameters.AddWithValue("@Cizi_Kod", Strings.Left(CtlMinicrossItem1.Kod & "", 50))
             MySQLcmd.Parameters.AddWithValue("@Cizi_Znacka", Strings.Left(CtlMinicrossItem1.Znacka & "", 50))
             MySQLcmd.Parameters.AddWithValue("@Poznamka", Strings.Left(TxtPoznamka.Text & "", 100))
-            MySQLcmd.ExecuteNonQuery()
+            Try
+                MySQLcmd.ExecuteNonQuery()
+            Finally
+                NETCore.Database.Close(MySQLcmd)
+            End Try
 
-            NETCore.Database.Close(MySQLcmd)
+            iUlozeno = True
 
         Catch ex As Exception
-            ' Errors are reported here and not rethrown, so callers such as Closing carry on as if
-            ' the update had run.
+            ' Errors are reported here and not rethrown; callers check iUlozeno to see whether
+            ' the update ran.
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
@@ -637,6 +644,7 @@ Public Class Polozka_ASTPriplatek
             If ValidateForm() = True Then
 
                 Ulozit()
+                If iUlozeno = False Then e.Cancel = True
 
             Else
 
@@ -653,6 +661,7 @@ Public Class Polozka_ASTPriplatek
             If ValidateForm() = True Then
 
                 Ulozit()
+                If iUlozeno = False Then e.Cancel = True
 
             Else
 
@@ -912,6 +921,7 @@ Public Class Polozka_ASTPriplatek
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(871), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
 
                 Ulozit()
+                If iUlozeno = False Then Exit Sub
 
                 AddNewMode = False
 
@@ -934,6 +944,7 @@ Public Class Polozka_ASTPriplatek
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(872), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
 
                 Ulozit()
+                If iUlozeno = False Then Exit Sub
 
                 AddNewMode = False
 
