@@ -61,7 +61,7 @@ Partial Public Class Polozka_Cenina
                 s = s & "Cena_Celkem_PoSleve=" & cSQLnum(Math.Abs(nm_Cena_Celkem.Value)) & ", "
                 s = s & "Cena_Celkem_PoSleve_Cizi=" & cSQLnum(Math.Abs(nm_Cena_Celkem_Cizi.Value)) & ", "
 
-                s = s & "Cena_MJ_Nakupni=" & cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1) & ", "
+                s = s & "Cena_MJ_Nakupni=" & cSQLnum(Math.Abs(nm_Cena_MJ.Value)) & ", "
                 ' The VAT amount is the gross after discount minus the net total, e.g. 121 - 100 =
                 ' 21.
                 s = s & "Cena_Celkem_DPH=" & cSQLnum(nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) & ", "
