@@ -141,17 +141,17 @@ Partial Public Class Polozka_Cenina
 
 
             If iDivide = False Then
-                nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value * iKurz
-                nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value * iKurz
-                nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value * iKurz
-                nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value * iKurz
-                nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value * iKurz
-            Else
                 nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value / iKurz
                 nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value / iKurz
                 nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value / iKurz
                 nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value / iKurz
                 nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value / iKurz
+            Else
+                nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value * iKurz
+                nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value * iKurz
+                nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value * iKurz
+                nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value * iKurz
+                nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value * iKurz
             End If
         Catch
 
@@ -397,6 +397,7 @@ Partial Public Class Polozka_Cenina
         ' further.
         If AddNewMode = True Then
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(857), MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
+            If Not ValidateForm() Then Exit Sub
             Call Ulozit()
             AddNewMode = False
         End If
@@ -409,6 +410,7 @@ Partial Public Class Polozka_Cenina
         ' and stop treating it as new.
         If AddNewMode = True Then
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(858), MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
+            If Not ValidateForm() Then Exit Sub
             Call Ulozit()
             AddNewMode = False
         End If
