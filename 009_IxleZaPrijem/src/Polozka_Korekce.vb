@@ -56,11 +56,17 @@ Public Class Polozka_Korekce
         ' Nacist runs after the currency labels are set and before the read-only state is applied,
         ' so the loaded values are in place when the editors are locked.
         Nacist()
-        ' Read-only locks only the two foreign correction editors. The message is shown in both
+        ' Read-only locks the correction and after-correction editors. The message is shown in both
         ' branches.
         If iReadOnly = True Then
             nm_ZakladCizi.ReadOnly = True
             nm_DanCizi.ReadOnly = True
+            nm_Zaklad.ReadOnly = True
+            nm_Dan.ReadOnly = True
+            nmPo_BezDPH.ReadOnly = True
+            nmPo_DPH.ReadOnly = True
+            nmPo_BezDPH_Cizi.ReadOnly = True
+            nmPo_DPH_Cizi.ReadOnly = True
             InfoLabel1.SetInfoText(iReadOnlyMsg, Me.Height)
         Else
             InfoLabel1.SetInfoText(iReadOnlyMsg, Me.Height)
@@ -103,7 +109,7 @@ Public Class Polozka_Korekce
                                "           0.0000 + Sum(isnull(Cena_Celkem_PoSleve_Cizi,0)) as ZakladCizi , " + _
                                "           0.0000 + Sum(isnull(Cena_Celkem_DPH_Cizi,0)) as DanCizi," + _
                             "           0.0000 + (Sum(isnull(Cena_Celkem_PoSleve_Cizi,0)) + Sum(isnull(Cena_Celkem_DPH_Cizi,0))) as CelkemCizi" + _
-                            " FROM       (SELECT * FROM DOKLADY_Polozky with (nolock) WHERE ID_Doklad=" + CStr(iIDDoklad) + " AND ID<>" + CStr(iID) + ") DOKLADY_Polozky  "
+                            " FROM       (SELECT * FROM DOKLADY_Polozky with (nolock) WHERE " + If(iTypZobrazeni = Doklady.Prijate.Enums.TypZobrazeniPolozek.DodaciList, "ID_DodaciList", "ID_Doklad") + "=" + CStr(iIDDoklad) + " AND ID<>" + CStr(iID) + ") DOKLADY_Polozky  "
             oCmd.Connection = Database.Connection
             oRead = oCmd.ExecuteReader
             If oRead.Read Then
@@ -169,9 +175,10 @@ Public Class Polozka_Korekce
         Dim sSql As String
         oCmd.Connection = Database.Connection
         Try
+            If iReadOnly Then Exit Sub
             sSql = "UPDATE DOKLADY_Polozky SET "
             ' The document ID goes to ID_Doklad or ID_DodaciList depending on the display type.
-            ' Nacist always reads by ID_Doklad.
+            ' Nacist reads by the same column.
             If iTypZobrazeni = Doklady.Prijate.Enums.TypZobrazeniPolozek.DokladFaktura Then
                 sSql &= " ID_Doklad=" & iIDDoklad & ", "
             ElseIf iTypZobrazeni = Doklady.Prijate.Enums.TypZobrazeniPolozek.DodaciList Then
@@ -509,6 +516,8 @@ Public Class Polozka_Korekce
 
     Private Sub VypocetZmenouKorekce(ByVal IgnoreLoaded As Boolean)
         If Not iLoaded And Not IgnoreLoaded Then Exit Sub
+        Dim bLoaded As Boolean = iLoaded
+        iLoaded = False
 
         ' The after-correction value is the before value plus the correction, added separately in
         ' each currency rather than converted by the rate. For example, a before base of 1000 plus
@@ -519,12 +528,13 @@ Public Class Polozka_Korekce
         nmPo_BezDPH_Cizi.Value = nmPred_BezDPH_Cizi.Value + nm_ZakladCizi.Value
         nmPo_DPH_Cizi.Value = nmPred_DPH_Cizi.Value + nm_DanCizi.Value
 
-        ' Writing the after-correction editors fires their ValueChanged handlers while iLoaded is
-        ' True. Those handlers convert between currencies and pass the change back through
+        ' iLoaded is cleared while the after-correction editors are written, so their ValueChanged
+        ' handlers exit at once and do not pass the change back through
         ' VypocetZmenouCastkyPoKorekci.
         nmPo_Celkem.Value = nmPo_BezDPH.Value + nmPo_DPH.Value
 
         nmPo_Celkem_Cizi.Value = nmPo_BezDPH_Cizi.Value + nmPo_DPH_Cizi.Value
+        iLoaded = bLoaded
 
     End Sub
 
