@@ -103,7 +103,7 @@ Partial Public Class Polozka_Majetek
                 TxtPoznamka.Text = Trim(Rs.Item("Poznamka") & "")
 
             Else
-                Ixleza.Controls.UI.MsgboxTranslated(Err.Description)
+                Ixleza.Controls.UI.MsgboxTranslated("Polozka dokladu nebyla nalezena.")
             End If
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
