@@ -50,8 +50,8 @@ Partial Public Class Polozka_Majetek
                 qry = qry & "Cena_Celkem_PoSleve_Cizi=" & cSQLnum(Math.Abs(nm_Cena_PoSleve_Cizi.Value)) & ", "
                 qry = qry & "Cena_MJ_Nakupni=" & cSQLnum(Math.Abs(nm_Cena_MJ_PoSleve.Value)) & ", "
                 ' Per-unit VAT is the line's VAT divided by quantity, e.g. (121 - 100) / 2 = 10.5.
-                ' The minus branch does not write this column.
-                qry = qry & "Cena_MJ_DPH=" & cSQLnum((nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value) / nmeMnozstvi.Value) & ", "
+                ' A zero quantity stores zero per-unit VAT.
+                qry = qry & "Cena_MJ_DPH=" & cSQLnum(If(nmeMnozstvi.Value = 0, 0, (nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value) / nmeMnozstvi.Value)) & ", "
                 qry = qry & "Cena_Celkem_DPH=" & cSQLnum(nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value) & ", "
                 qry = qry & "Cena_Celkem_DPH_Cizi=" & cSQLnum(nm_Cena_PoSleve_SDPH_Cizi.Value - nm_Cena_PoSleve_Cizi.Value) & ", "
             ElseIf ChkMinusem.Checked = True Then
@@ -70,6 +70,7 @@ Partial Public Class Polozka_Majetek
                 qry = qry & "Cena_Celkem_PoSleve=" & cSQLnum(Math.Abs(nm_Cena_PoSleve.Value) * (-1)) & ", "
                 qry = qry & "Cena_Celkem_PoSleve_Cizi=" & cSQLnum(Math.Abs(nm_Cena_PoSleve_Cizi.Value) * (-1)) & ", "
                 qry = qry & "Cena_MJ_Nakupni=" & cSQLnum(Math.Abs(nm_Cena_MJ_PoSleve.Value) * (-1)) & ", "
+                qry = qry & "Cena_MJ_DPH=" & cSQLnum(If(nmeMnozstvi.Value = 0, 0, Math.Abs((nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value) / nmeMnozstvi.Value) * (-1))) & ", "
                 ' The VAT difference is made absolute before negating, so it ends up negative like
                 ' the other amounts.
                 qry = qry & "Cena_Celkem_DPH=" & cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value) * (-1)) & ", "
