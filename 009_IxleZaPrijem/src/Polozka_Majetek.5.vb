@@ -55,8 +55,6 @@ Partial Public Class Polozka_Majetek
             ' A quantity of zero or less leaves the loop empty, so no asset is created.
             Dim iQuantity As Integer = nmeMnozstvi.Value
             For i As Integer = 1 To iQuantity
-                Dim iIDMajetek As Integer = NewID("MAJETEK")
-                'ID sloupce může být vloženo ze standardního číselníku
                 Add_Majetek_Polozka(iIDDoklad, IDPolozka, CastkaMJ, Popis)
             Next
         End If
