@@ -53,7 +53,7 @@ Partial Public Class Polozka_Ostatni
                 sSQL = sSQL & "Cena_Celkem_PoSleve=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem.Value)) & ", "
                 sSQL = sSQL & "Cena_Celkem_PoSleve_Cizi=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem_Cizi.Value)) & ", "
 
-                sSQL = sSQL & "Cena_MJ_Nakupni=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * (-1)) & ", "
+                sSQL = sSQL & "Cena_MJ_Nakupni=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value)) & ", "
                 ' VAT is gross minus net, e.g. 121 - 100 = 21. Here it is not made absolute, so
                 ' mismatched inputs can give a negative VAT.
                 sSQL = sSQL & "Cena_Celkem_DPH=" & Core.NETCore.Database.cSQLnum(nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) & ", "
