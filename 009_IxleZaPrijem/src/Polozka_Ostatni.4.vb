@@ -145,7 +145,7 @@ Partial Public Class Polozka_Ostatni
 
     ''' <summary>
     ''' Mirror of Prepocet_Cizi for the home-currency fields. Only quantity, home unit price and
-    ''' discount percent are inputs. It does not recalculate the VAT amounts.
+    ''' discount percent are inputs. It then recalculates the VAT amounts.
     ''' </summary>
     Private Sub Prepocet_Vlastni()
         Try
@@ -170,6 +170,7 @@ Partial Public Class Polozka_Ostatni
                 nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value / iKurz
             End If
             '########################
+            Prepocet_DPH()
         Catch
         End Try
     End Sub
@@ -394,6 +395,7 @@ Partial Public Class Polozka_Ostatni
     ''' </summary>
     Private Sub BtnPredkontace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPredkontace.Click
         If AddNewMode = True Then
+            If ValidateForm() = False Then Exit Sub
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(863), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                 Ulozit()
                 AddNewMode = False
@@ -410,6 +412,7 @@ Partial Public Class Polozka_Ostatni
     ''' </summary>
     Private Sub BtnCleneniDPH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCleneniDPH.Click
         If AddNewMode = True Then
+            If ValidateForm() = False Then Exit Sub
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(864), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                 Ulozit()
                 AddNewMode = False
