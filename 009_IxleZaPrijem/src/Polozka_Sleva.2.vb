@@ -6,6 +6,8 @@ Imports Core.NETCore.UI
 Partial Public Class Polozka_Sleva
     Inherits Ixleza.Controls.IForm
 
+    Private bUlozeno As Boolean
+
 #Region "Nacist"
     Private Sub Nacist()
 
@@ -121,6 +123,7 @@ Partial Public Class Polozka_Sleva
 
     Private Sub Ulozit()
 
+        bUlozeno = False
         Dim cmd_Update As New SqlClient.SqlCommand
         cmd_Update.Connection = Core.NETCore.Database.Connection
 
@@ -219,6 +222,7 @@ Partial Public Class Polozka_Sleva
             'provedeni SQL prikazu
             cmd_Update.CommandText = sSQL
             cmd_Update.ExecuteNonQuery()
+            bUlozeno = True
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
@@ -383,6 +387,7 @@ Partial Public Class Polozka_Sleva
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If Not bUlozeno Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
