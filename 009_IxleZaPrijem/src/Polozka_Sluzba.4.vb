@@ -40,7 +40,7 @@ Partial Public Class Polozka_Sluzba
             ' Math.Abs, then is negated when the box is checked, so entering -50 or 50 both save
             ' 50 unchecked and -50 checked.
             If ChkMinusem.Checked = False Then
-                iSqlCommand += "Mnozstvi_Prijem=" & NETCore.Database.cSQLnum(nmeMnozstvi.Value) & ", "
+                iSqlCommand += "Mnozstvi_Prijem=" & NETCore.Database.cSQLnum(Math.Abs(nmeMnozstvi.Value)) & ", "
                 iSqlCommand += "ID_MJednotka=" & cboMJednotky.SelectedItem.DataValue & ", "
                 iSqlCommand += "Cena_MJ_Pult=" & "0" & ", "
                 iSqlCommand += "Cena_MJ=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value), NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
@@ -103,9 +103,9 @@ Partial Public Class Polozka_Sluzba
             iSqlCommand += "Kurz=" & NETCore.Database.cSQLnum(iKurz) & ", "
             iSqlCommand += "Poznamka='" & NETCore.Database.CorrectSQLString(TxtPoznamka.Text, 100) & "', "
             iSqlCommand += "AST_Zaloha_Dodano=" & "0" & ", "
-            iSqlCommand += "Zaruka_Dny=" & "0" & ", "
-            iSqlCommand += "Zaruka_Mesice=" & "0" & ", "
-            iSqlCommand += "Zaruka_Roky=" & "0" & ", "
+            iSqlCommand += "Zaruka_Dny=" & "Zaruka_Dny" & ", "
+            iSqlCommand += "Zaruka_Mesice=" & "Zaruka_Mesice" & ", "
+            iSqlCommand += "Zaruka_Roky=" & "Zaruka_Roky" & ", "
             iSqlCommand += "ID_Pripad=" & AX_ObchodniPripad1.IDPripad & " "
             iSqlCommand += "WHERE ID=" & iID
             iQuery.CommandText = iSqlCommand
