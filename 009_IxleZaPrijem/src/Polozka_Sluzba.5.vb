@@ -159,18 +159,19 @@ Partial Public Class Polozka_Sluzba
             nm_Cena_PoSleve.Value = nm_Cena_Celkem.Value - (nm_Cena_Celkem.Value / 100 * nm_Sleva_Procenta.Value)
             nm_Sleva_Castka.Value = nm_Cena_Celkem.Value - nm_Cena_PoSleve.Value
             If Not iDivide Then
-                nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value * iKurz
-                nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value * iKurz
-                nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value * iKurz
-                nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value * iKurz
-                nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value * iKurz
-            Else
                 nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value / iKurz
                 nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value / iKurz
                 nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value / iKurz
                 nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value / iKurz
                 nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value / iKurz
+            Else
+                nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value * iKurz
+                nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value * iKurz
+                nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value * iKurz
+                nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value * iKurz
+                nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value * iKurz
             End If
+            Prepocet_DPH()
         Catch
         End Try
     End Sub
