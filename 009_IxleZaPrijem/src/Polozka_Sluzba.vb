@@ -191,6 +191,7 @@ Partial Public Class Polozka_Sluzba
             nm_Cena_PoSleve.ReadOnly = True
             nm_Cena_PoSleve_Cizi.ReadOnly = True
             nm_Cena_PoSleve_SDPH.ReadOnly = True
+            nm_Cena_PoSleve_SDPH_Cizi.ReadOnly = True
             nm_Sleva_Castka.ReadOnly = True
             nm_Sleva_Castka_Cizi.ReadOnly = True
             nm_Sleva_Procenta.ReadOnly = True
