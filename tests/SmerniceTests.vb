@@ -186,4 +186,35 @@ Public Class SmerniceTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AFolderWithADirectiveShowsItsSubfoldersAndTheRootIsNotDeleted()
+        Dim IDFolder = CInt(Value("INSERT INTO SMERNICE_Struktura (ID_Parent, Nazev, Deleted) VALUES (-1, N'Sklad', 0); SELECT SCOPE_IDENTITY()"))
+        Dim IDSub = CInt(Value("INSERT INTO SMERNICE_Struktura (ID_Parent, Nazev, Deleted) VALUES (@ID, N'Vozíky', 0); SELECT SCOPE_IDENTITY()", IDFolder))
+        Dim IDSmernice = CInt(Value("INSERT INTO SMERNICE (ID_Folder, Nazev, ID_Typ) VALUES (@ID, N'Skladový řád', 1); SELECT SCOPE_IDENTITY()", IDFolder))
+        Try
+            Using F = Open()
+                Dim Tree = Find(Of UltraTree)(F, "UltraTree1")
+                Dim Ctl = Find(Of SmerniceTree)(F, "SmerniceTree1")
+                ' The folder's directive does not hide its subfolder.
+                Assert.Same(Tree.GetNodeByKey(CStr(IDFolder)), Tree.GetNodeByKey(CStr(IDSub)).Parent)
+
+                ' With the directive selected, a new folder goes into the directive's folder.
+                Tree.GetNodeByKey(IDSmernice & "_F").Selected = True
+                Ctl.AddFolder()
+                Tree.SelectedNodes(0).EndEdit(True)
+                Assert.Equal(IDFolder, CInt(Value("SELECT ID_Parent FROM SMERNICE_Struktura WHERE ID=@ID", CInt(Tree.SelectedNodes(0).Key))))
+
+                ' Delete with the root selected deletes nothing.
+                Tree.Nodes(0).Selected = True
+                Ctl.DeleteFolder()
+                Assert.Equal(1, Tree.Nodes.Count)
+                Assert.Equal(3, CInt(Value("SELECT count(*) FROM SMERNICE_Struktura WHERE ID=@ID OR ID_Parent=@ID", IDFolder)))
+                Assert.Equal(1, CInt(Value("SELECT count(*) FROM SMERNICE WHERE ID_Folder=@ID", IDFolder)))
+            End Using
+        Finally
+            Value("DELETE SMERNICE WHERE ID=@ID", IDSmernice)
+            Value("DELETE SMERNICE_Struktura WHERE ID=@ID OR ID_Parent=@ID", IDFolder)
+        End Try
+    End Sub
+
 End Class
