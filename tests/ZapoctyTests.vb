@@ -236,4 +236,34 @@ Public Class ZapoctyTests
         Klik(Find(Of Control)(Application.OpenForms.OfType(Of IxleZa.Zapocty.FrmZapocet).Single, "NButton2"))
         Assert.Equal(444.5, CDbl(Value("SELECT sum(U.Castka) FROM DOKLADY_Uhrady U JOIN DOKLADY D ON D.ID=U.ID_Doklad WHERE D.ID_Kontakt=@ID AND D.Cislo_Dokladu=N'FP001-2'", Partner)))
     End Sub
+
+    <Fact>
+    Public Sub NovyZapocetJinehoZakaznika()
+        ' A new offset for the partner whose customer is changed on the form before its first
+        ' save belongs to the customer chosen.
+        Dim Jiny = Insert("SYSTEM_Kontakty", "INSERT INTO SYSTEM_Kontakty (NazevFirmy, TypKontaktu, ID_Mena) VALUES (N'Jiný partner Zápočet', 0, 1)")
+        Made.Insert(0, "DELETE FROM DOKLADY WHERE ID_Kontakt=" & Jiny)
+        Dim ID = Core.NETCore.Doklady.Ostatni.Zapocet.GetNew.Add(Partner)
+        Dim Okno = Application.OpenForms.OfType(Of IxleZa.Zapocty.FrmZapocet).Single
+        Find(Of Ixleza.Partneri.ctlPartner)(Okno, "AX_Zakaznik1").IDKontakt = Jiny
+        Okno.ConfirmDialog()
+        Assert.Equal(Jiny, CInt(Value("SELECT ID_Kontakt FROM DOKLADY WHERE ID=@ID", ID)))
+    End Sub
+
+    <Fact>
+    Public Sub TiskVUzamcenemObdobiNeuklada()
+        ' An offset of a locked month: Tisk prints it without saving the note changed on the form.
+        Insert("PERIODY_Uzamceni", "INSERT INTO PERIODY_Uzamceni (Rok, Mesic) VALUES (2001, 1)")
+        Dim ID = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Datum, Datum_Splatnost, Cislo_Dokladu, ID_Kontakt, ID_Stredisko, ID_Mena, ID_Mena_Cizi, Kurz, UCT_Rok, UCT_Mesic) " &
+                            "VALUES (3, 15551, '2001-01-15', '2001-01-15', N'ZAP001-U', @ID, 1, 1, 1, 1, 2001, 1); SELECT SCOPE_IDENTITY()", Partner))
+        Core.NETCore.Doklady.Ostatni.Zapocet.GetNew.Open(ID)
+        Dim Okno = Application.OpenForms.OfType(Of IxleZa.Zapocty.FrmZapocet).Single
+        Find(Of Control)(Okno, "TxtPoznamka").Text = "v uzamčeném měsíci"
+        WithDialog(Sub() Klik(Find(Of Control)(Okno, "btnPrint")), Function(d) d.Text = "Zápočet",
+                   Function(d)
+                       d.Close()
+                       Return True
+                   End Function)
+        Assert.Equal("", Value("SELECT isnull(Poznamka, '') FROM DOKLADY WHERE ID=@ID", ID))
+    End Sub
 End Class
