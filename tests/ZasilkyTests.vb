@@ -205,4 +205,66 @@ Public Class ZasilkyTests
             Assert.Equal("ANO", CStr(Find(Of UltraGrid)(Seznam, "Grd").Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID).Cells("Odeslano_Dod").Value))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NewShipment_PrintedTwiceThenClosed_KeepsItsRowNumberAndOpenFields()
+        Using F As New Seznam_Zasilky_Udodavatele
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Zasilky_Dodavatel)(F, "Zasilky_Dodavatel1")
+            Dim ID As Integer, Cisla As New List(Of String), Otevrena As Boolean, Datum, DatumZaznamu As String, Zavreno As Boolean
+            Driving(Function(d, n)
+                        If TypeOf d Is TiskZasilkaDodavatel Then
+                            ' The print dialog of the saved shipment: its number noted, the dialog closed.
+                            If n > 1 Then Return Nothing
+                            ID = CInt(d.Tag)
+                            Cisla.Add(CStr(Value("SELECT Cislo FROM ZASILKY_DODAVATEL WHERE ID=@ID", ID)))
+                            Return DirectCast(d.CancelButton, Button)
+                        End If
+                        If TypeOf d IsNot Add_Zasilka_Dodavatel Then Return Nothing
+                        If n = 1 Then Vyplnit(d, PartnerA, "DOD-6", "Test 002 tištěná") : Return Find(Of Button)(d, "BtnPrint")
+                        If Cisla.Count = 1 AndAlso Datum Is Nothing Then
+                            ' Saved, not sent: the fields stay open and the date is the creation date.
+                            Otevrena = Find(Of Control)(d, "TxtCisloDodavatele").Enabled
+                            Datum = Find(Of Control)(d, "LblDatum").Text
+                            DatumZaznamu = Trim(Value("SELECT Datum FROM ZASILKY_DODAVATEL WHERE ID=@ID", ID) & "")
+                            Return Find(Of Button)(d, "BtnPrint")
+                        End If
+                        If Cisla.Count = 2 AndAlso Not Zavreno Then Zavreno = True : Return Find(Of Button)(d, "BtnStorno")
+                        Return Nothing
+                    End Function, Sub() ClickTool(Seznam, "Add"))
+            Assert.True(Otevrena)
+            Assert.Equal(DatumZaznamu, Datum)
+            ' One number for both prints, and the printed shipment stays after Zavřít.
+            Assert.Equal(Cisla(0), Cisla(1))
+            Assert.Equal(1, CInt(Value("SELECT COUNT(*) FROM ZASILKY_DODAVATEL WHERE ID=@ID AND Valid=1", ID)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClick_OpensTheShipmentUnderThePointer()
+        Dim Vybrana = CInt(Value("INSERT INTO ZASILKY_DODAVATEL (ID_Kontakt, Datum, Cislo_Dod, Valid) VALUES (" & PartnerA & ", getdate(), N'DOD-7', 1); SELECT SCOPE_IDENTITY()"))
+        Dim Jina = CInt(Value("INSERT INTO ZASILKY_DODAVATEL (ID_Kontakt, Datum, Cislo_Dod, Valid) VALUES (" & PartnerB & ", getdate(), N'DOD-8', 1); SELECT SCOPE_IDENTITY()"))
+        Using F As New Seznam_Zasilky_Udodavatele
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Zasilky_Dodavatel)(F, "Zasilky_Dodavatel1")
+            Dim Grd = Find(Of UltraGrid)(Seznam, "Grd")
+            Grd.Selected.Rows.Clear()
+            Row(Grd, Vybrana).Selected = True
+            ' The pointer on a cell of the other row; a cell click here selects no row.
+            Dim Tabulka As DataGridView = Grd
+            Tabulka.FirstDisplayedScrollingRowIndex = Row(Grd, Jina).Index
+            Dim Sloupec = Tabulka.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible AndAlso c.DataPropertyName = "Cislo_Dod")
+            Dim Bunka = Tabulka.GetCellDisplayRectangle(Sloupec.Index, Row(Grd, Jina).Index, False)
+            GetType(Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grd, {New MouseEventArgs(MouseButtons.None, 0, Bunka.X + 2, Bunka.Y + 2, 0)})
+            Dim Otevrena As String = Nothing
+            Driving(Function(d, n)
+                        If n > 1 OrElse TypeOf d IsNot Add_Zasilka_Dodavatel Then Return Nothing
+                        Otevrena = Find(Of Control)(d, "TxtCisloDodavatele").Text
+                        Return Find(Of Button)(d, "BtnStorno")
+                    End Function, Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grd, {EventArgs.Empty}))
+            Assert.Equal("DOD-8", Otevrena)
+        End Using
+    End Sub
 End Class
