@@ -85,4 +85,38 @@ Public Class ControlsTests
             Assert.Equal("Šroub" & vbCrLf & "Podložka", Clipboard.GetText)
         End Using
     End Sub
+
+    ' Issue 113: IForm.vb
+
+    ''' <summary>
+    ''' A window (an MDI child) closes while its floating child asks about unsaved changes and the
+    ''' user cancels: the child is asked once and stays, the window closes.
+    ''' </summary>
+    <Fact>
+    Public Sub ClosingAWindowAsksACancellingChildOnce()
+        Dim Before = UI.MDIForm
+        Using Main As New IMDIForm With {.Size = New Size(800, 600)}
+            Main.Show()
+            Dim Owner As New IForm With {.MdiParent = Main}
+            Owner.Show()
+            Dim Child As New IForm
+            Dim Asked As Integer = 0
+            ' Cancelled on the first three asks only, so that a loop that asks again ends.
+            AddHandler Child.FormClosing, Sub(s, e)
+                                              Asked += 1
+                                              e.Cancel = Asked <= 3
+                                          End Sub
+            Owner.ChildManager.ShowForm(Child)
+            Application.DoEvents()
+
+            Owner.Close()
+            Application.DoEvents()
+
+            Assert.Equal(1, Asked)
+            Assert.True(Owner.IsDisposed)
+            Assert.False(Child.IsDisposed)
+            Child.Dispose()
+        End Using
+        UI.MDIForm = Before
+    End Sub
 End Class
