@@ -142,6 +142,24 @@ Public Class SkladKartyTests
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Karty WHERE ID=@ID", Prazdna)))
     End Sub
 
+    ''' <summary>A selection of two cards where the later one still has stock is not deleted, neither card.</summary>
+    <Fact>
+    Public Sub SkladPodkarty_DeleteKeepsASelectionWithANonDeletableCard()
+        Dim Prazdna = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO) VALUES (1, @ID, 0); SELECT SCOPE_IDENTITY()", Produkt))
+        Using F = SeznamKaret()
+            Dim Grd = Find(Of Core.IxleZaGrid)(F, "IxleZaGrid1")
+            WaitFor(Function() Radek(Grd, Prazdna) IsNot Nothing)
+            ' The card listed first is deletable (no stock, no movement), the one listed after it has stock.
+            Dim Radky = {Radek(Grd, Karta), Radek(Grd, Prazdna)}.OrderBy(Function(r) r.Index).ToList
+            Value("UPDATE SKLAD_Karty SET MJ_FIFO=0 WHERE ID=@ID", CInt(Radky(0).Cells("ID").Value))
+            Value("UPDATE SKLAD_Karty SET MJ_FIFO=4 WHERE ID=@ID", CInt(Radky(1).Cells("ID").Value))
+            Grd.Selected.Rows.Clear()
+            Radky.ForEach(Sub(r) r.Selected = True)
+            Answering(DialogResult.Yes, Sub() ClickTool(F, "Delete"))
+        End Using
+        Assert.Equal(2, CInt(Value("SELECT count(*) FROM SKLAD_Karty WHERE ID_Produkt=@ID", Produkt)))
+    End Sub
+
     ''' <summary>
     ''' The stock card's tool tools_FIFO_Recount, the card opened by a double-click in SKLAD_PODKARTY
     ''' (PCLKarty, inside the main window); returns the texts of the message boxes it shows.
@@ -248,9 +266,10 @@ Public Class SkladKartyTests
 
     ''' <summary>
     ''' Opens EXPEDICE as 020's MainForm.RunModuleInternal does (right 273, PripravaVydeje), picks the
-    ''' order in the list, leaves the delivery-note print unticked and presses Výdejka.
+    ''' order in the list, leaves the delivery-note print unticked and presses Výdejka (and, after Znovu,
+    ''' presses it again).
     ''' </summary>
-    Private Sub Expedovat()
+    Private Sub Expedovat(Optional Znovu As Action = Nothing)
         Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(273))
         Using F As New IxleZa.Sklad.PripravaVydeje With {.ModuleKey = "EXPEDICE"}
             F.Show()
@@ -261,6 +280,10 @@ Public Class SkladKartyTests
             Assert.Equal("T008K-OBJ", Find(Of Control)(Detail, "LblCislo").Text)
             Find(Of CheckBox)(Detail, "chkNabizetTiskVydejky").Checked = False
             Find(Of Button)(Detail, "BtnVydejka").PerformClick()
+            If Znovu IsNot Nothing Then
+                Znovu()
+                Find(Of Button)(Detail, "BtnVydejka").PerformClick()
+            End If
         End Using
     End Sub
 
@@ -298,5 +321,13 @@ Public Class SkladKartyTests
         Expedovat()
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Prijemky WHERE ID_Objednavka=@ID", Objednavka)))
         Assert.Equal(4.0, CDbl(Value("SELECT MJ_FIFO FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+    End Sub
+
+    ''' <summary>Once the stock is made up (5 on the card), a second Výdejka issues the order despite the earlier warning.</summary>
+    <Fact>
+    Public Sub Expedice_StockMadeUpAfterTheWarningIssues()
+        ObjednavkaKExpedici(5)
+        Expedovat(Sub() Value("UPDATE SKLAD_Karty SET MJ_FIFO=5 WHERE ID=@ID", Karta))
+        Assert.Equal(5.0, CDbl(Value("SELECT Mnozstvi_Vydej FROM DOKLADY_Polozky WHERE ID_Prijemka=(SELECT ID FROM DOKLADY_Prijemky WHERE ID_Objednavka=@ID)", Objednavka)))
     End Sub
 End Class

@@ -108,6 +108,27 @@ Public Class SkladSkupinaTests
         Assert.Equal(1, CInt(Value("SELECT ModifiedIDUser FROM SKLAD_Produkty_MinMax_Season WHERE ID_Skupina=@ID", Skupina)))
     End Sub
 
+    ''' <summary>
+    ''' OK on a card whose minimum and maximum belong to the other level (not loaded, disabled) keeps
+    ''' the stored ones: the group card under priority 2 (SkladovaKarta), the stock card under 1.
+    ''' </summary>
+    <Fact>
+    Public Sub MinMaxOfTheOtherLevelKeptOnOK()
+        Value("UPDATE Z_SYSTEM_GLOBAL_SETTING SET SET_VALUE='2' WHERE SET_ID=70000002")
+        Find(Of Button)(KartaSkupiny(), "BtnOK").PerformClick()
+        Assert.Equal(3.0, CDbl(Value("SELECT MJ_Min FROM SKLAD_Produkty_MinMax WHERE ID_Skupina=@ID AND ID_Sklad=1", Skupina)))
+        Assert.Equal(8.0, CDbl(Value("SELECT MJ_Max FROM SKLAD_Produkty_MinMax WHERE ID_Skupina=@ID AND ID_Sklad=1", Skupina)))
+        Value("UPDATE Z_SYSTEM_GLOBAL_SETTING SET SET_VALUE='1' WHERE SET_ID=70000002")
+        Dim Karta = CInt(Value("SELECT SKLAD_Karty.ID FROM SKLAD_Karty JOIN SKLAD_Produkty ON SKLAD_Produkty.ID=SKLAD_Karty.ID_Produkt WHERE SKLAD_Produkty.ID_Parent=@ID", Skupina))
+        Value("UPDATE SKLAD_Karty SET Minimum_MJ=2, Maximum_MJ=6 WHERE ID=@ID", Karta)
+        Using K As New IxleZa.Sklad.frmSkladovaKarta(Karta, False)
+            K.Show()
+            Find(Of Button)(K, "BtnOK").PerformClick()
+        End Using
+        Assert.Equal(2.0, CDbl(Value("SELECT Minimum_MJ FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+        Assert.Equal(6.0, CDbl(Value("SELECT Maximum_MJ FROM SKLAD_Karty WHERE ID=@ID", Karta)))
+    End Sub
+
     ''' <summary>A group whose min/max is locked (HOLDMIN) shows its minimum and maximum but cannot edit them.</summary>
     <Fact>
     Public Sub GroupCard_LockedMinMaxNotEditable()
