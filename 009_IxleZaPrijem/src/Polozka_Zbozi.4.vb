@@ -51,7 +51,7 @@ Partial Public Class Polozka_Zbozi
                 ' Val(... & "") turns a NULL column into 0. DateSerial rolls month overflow
                 ' into the following year, so month 10 plus 6 months gives April of the next
                 ' year.
-                txtZarukaDo.Text = Format(DateSerial(dnesniDatum.Year + Val(rsRead("Zaruka_Roky") & ""), dnesniDatum.Month + Val(rsRead("Zaruka_Mesice") & ""), dnesniDatum.Day + Val(rsRead("Zaruka_Roky") & "")), "dd.MM.yyyy")
+                txtZarukaDo.Text = Format(DateSerial(dnesniDatum.Year + Val(rsRead("Zaruka_Roky") & ""), dnesniDatum.Month + Val(rsRead("Zaruka_Mesice") & ""), dnesniDatum.Day + Val(rsRead("Zaruka_Dny") & "")), "dd.MM.yyyy")
             End If
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
