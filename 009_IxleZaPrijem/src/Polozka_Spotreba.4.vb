@@ -75,8 +75,8 @@ Partial Public Class Polozka_Spotreba
     End Sub
 
     ''' <summary>
-    ''' Does the same starting from domestic prices, converting to foreign with the same rate
-    ''' direction. The VAT-inclusive fields are not touched here.
+    ''' Does the same starting from domestic prices, converting to foreign the inverse way, and
+    ''' then refreshes the VAT-inclusive fields.
     ''' </summary>
     Private Sub Prepocet_Vlastni()
         Try
@@ -86,18 +86,19 @@ Partial Public Class Polozka_Spotreba
             nm_Cena_PoSleve.Value = nm_Cena_Celkem.Value - ((nm_Cena_Celkem.Value / 100) * nm_Sleva_Procenta.Value)
             nm_Sleva_Castka.Value = nm_Cena_Celkem.Value - nm_Cena_PoSleve.Value
             If Not iDivide Then
-                nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value * iKurz
-                nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value * iKurz
-                nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value * iKurz
-                nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value * iKurz
-                nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value * iKurz
-            Else
                 nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value / iKurz
                 nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value / iKurz
                 nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value / iKurz
                 nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value / iKurz
                 nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value / iKurz
+            Else
+                nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value * iKurz
+                nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value * iKurz
+                nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value * iKurz
+                nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value * iKurz
+                nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value * iKurz
             End If
+            Prepocet_DPH()
         Catch ex As Exception
 
         End Try
