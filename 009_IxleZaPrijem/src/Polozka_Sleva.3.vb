@@ -3,9 +3,10 @@ Partial Public Class Polozka_Sleva
 
     ''' <summary>
     ''' Rebuilds every home-currency field from quantity, unit price and discount percent, then
-    ''' converts each to foreign currency. Example: quantity 2, unit price 150, discount 10 gives
-    ''' total 300, unit after discount 135, total after discount 270 and discount amount 30. Any
-    ''' exception stops the remaining assignments silently, so fields can be left partly updated.
+    ''' converts each to foreign currency and refreshes the VAT. Example: quantity 2, unit price
+    ''' 150, discount 10 gives total 300, unit after discount 135, total after discount 270 and
+    ''' discount amount 30. Any exception stops the remaining assignments silently, so fields can
+    ''' be left partly updated.
     ''' </summary>
     Private Sub Prepocet_Vlastni()
         Try
@@ -19,22 +20,23 @@ Partial Public Class Polozka_Sleva
             ' to the total.
             Me.nm_Sleva_Castka.Value = Me.nm_Cena_Celkem.Value - Me.nm_Cena_PoSleve.Value
 
-            ' iKurz is multiplied when iDivide is False and divided when True. With iKurz 25, a
-            ' unit price of 150 becomes 3750 in the first case and 6 in the second.
+            ' The inverse of Prepocet_Cizi: iKurz divides when iDivide is False and multiplies when
+            ' True. With iKurz 25, a unit price of 150 becomes 6 in the first case and 3750 in the
+            ' second.
             If iDivide = False Then
-                Me.nm_Cena_MJ_Cizi.Value = Me.nm_Cena_MJ.Value * iKurz
-                Me.nm_Cena_Celkem_Cizi.Value = Me.nm_Cena_Celkem.Value * iKurz
-                Me.nm_Sleva_Castka_Cizi.Value = Me.nm_Sleva_Castka.Value * iKurz
-                Me.nm_Cena_MJ_PoSleve_Cizi.Value = Me.nm_Cena_MJ_PoSleve.Value * iKurz
-                Me.nm_Cena_PoSleve_Cizi.Value = Me.nm_Cena_PoSleve.Value * iKurz
-            Else
                 Me.nm_Cena_MJ_Cizi.Value = Me.nm_Cena_MJ.Value / iKurz
                 Me.nm_Cena_Celkem_Cizi.Value = Me.nm_Cena_Celkem.Value / iKurz
                 Me.nm_Sleva_Castka_Cizi.Value = Me.nm_Sleva_Castka.Value / iKurz
                 Me.nm_Cena_MJ_PoSleve_Cizi.Value = Me.nm_Cena_MJ_PoSleve.Value / iKurz
                 Me.nm_Cena_PoSleve_Cizi.Value = Me.nm_Cena_PoSleve.Value / iKurz
+            Else
+                Me.nm_Cena_MJ_Cizi.Value = Me.nm_Cena_MJ.Value * iKurz
+                Me.nm_Cena_Celkem_Cizi.Value = Me.nm_Cena_Celkem.Value * iKurz
+                Me.nm_Sleva_Castka_Cizi.Value = Me.nm_Sleva_Castka.Value * iKurz
+                Me.nm_Cena_MJ_PoSleve_Cizi.Value = Me.nm_Cena_MJ_PoSleve.Value * iKurz
+                Me.nm_Cena_PoSleve_Cizi.Value = Me.nm_Cena_PoSleve.Value * iKurz
             End If
-
+            Prepocet_DPH()
 
         Catch
         End Try
