@@ -131,8 +131,7 @@ Partial Public Class Polozka_Cenina
         Try
             If Loaded = False Then Exit Sub
             ' Home-currency counterpart of Prepocet_Cizi. It uses the same percentage discount
-            ' rule, then writes the foreign fields. Unlike Prepocet_Cizi, it does not call
-            ' Prepocet_DPH.
+            ' rule, then writes the foreign fields and, like Prepocet_Cizi, calls Prepocet_DPH.
             nm_Cena_Celkem.Value = nmeMnozstvi.Value * nm_Cena_MJ.Value
 
             nm_Cena_MJ_PoSleve.Value = nm_Cena_MJ.Value - ((nm_Cena_MJ.Value / 100) * nm_Sleva_Procenta.Value)
@@ -153,6 +152,8 @@ Partial Public Class Polozka_Cenina
                 nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value * iKurz
                 nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value * iKurz
             End If
+
+            Call Prepocet_DPH()
         Catch
 
         End Try
