@@ -236,8 +236,8 @@ Partial Public Class Polozka_Majetek
 
         Try
             If Loaded = False Then Exit Sub
-            ' This mirrors Prepocet_Cizi but starts from the home-currency unit price. The VAT
-            ' totals are refreshed only by Prepocet_Cizi and by a change of VAT rate.
+            ' This mirrors Prepocet_Cizi but starts from the home-currency unit price, and then
+            ' refreshes the VAT totals as Prepocet_Cizi does.
             nm_Cena_Celkem.Value = nmeMnozstvi.Value * nm_Cena_MJ.Value
             nm_Cena_MJ_PoSleve.Value = nm_Cena_MJ.Value - ((nm_Cena_MJ.Value / 100) * nm_Sleva_Procenta.Value)
             nm_Cena_PoSleve.Value = nm_Cena_Celkem.Value - ((nm_Cena_Celkem.Value / 100) * nm_Sleva_Procenta.Value)
@@ -255,6 +255,7 @@ Partial Public Class Polozka_Majetek
                 nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value / iKurz
                 nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value / iKurz
             End If
+            Prepocet_DPH()
         Catch
         End Try
 
