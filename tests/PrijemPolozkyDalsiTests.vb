@@ -226,4 +226,42 @@ Public Class PrijemPolozkyDalsiTests
                                                   Nastav(Editor, "nmeMnozstvi", 0)
                                               End Sub)
     End Sub
+
+    ' Issue 113: Polozka_Cenina.2/.3, Nastaveni_Tiskopisu.
+
+    <Fact>
+    Public Sub VoucherPricedInTheHomeCurrencyIsConvertedAtTheInvoiceRate()
+        Value("UPDATE DOKLADY SET Kurz=25 WHERE ID=@ID", IDDoklad)
+        Dim Sazba As Double = -1
+        Pridat("Cenina", False,
+               Sub(Editor)
+                   Nastav(Editor, "CboSluzba", "Dálniční známka")
+                   Nastav(Editor, "nmeMnozstvi", 1)
+                   Jednotka(Editor)
+                   ' The home unit price, typed and left as a user does.
+                   Dim Cena = Editor.Controls.Find("nm_Cena_MJ", True).First()
+                   Nastav(Editor, "nm_Cena_MJ", 250)
+                   GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Cena, {EventArgs.Empty})
+                   Sazba = CDbl(Find(Of Ixleza.Controls.INumericEditor)(Editor, "nmDPHProcenta").Value)
+                   OK(Editor)
+               End Sub)
+        ' 250 at the rate 25 is 10 in the invoice's currency; a normal line's purchase price is positive.
+        Assert.Equal(250.0, CDbl(Polozka("Cena_MJ")))
+        Assert.Equal(10.0, CDbl(Polozka("Cena_MJ_Cizi")))
+        Assert.Equal(250.0, CDbl(Polozka("Cena_MJ_Nakupni")))
+        ' The VAT follows the new price.
+        Assert.Equal(250 * Sazba / 100, CDbl(Polozka("Cena_Celkem_DPH")), 2)
+    End Sub
+
+    <Fact>
+    Public Sub LabelSettingsSavedWithTheChosenTemplate()
+        ' The acceptance's label print (Prijem_Prejimka.SetReport) opens it with the default setting.
+        Dim IDStitek = CInt(Value("SELECT min(ID) FROM PRINT_Report WHERE ID_Skupina=202"))
+        Using Okno As New Nastaveni_Tiskopisu(New Core.NETCore.Produkty.Print.NastaveniSkladovyStitek)
+            Find(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(Okno, "chkTisk1ksStitku").Checked = True
+            Klik(Find(Of Control)(Okno, "btnSave"))
+            Assert.Equal(IDStitek, Okno.NastaveniStitek.IDLabel)
+            Assert.True(Okno.NastaveniStitek.Tisknout1ksStitku)
+        End Using
+    End Sub
 End Class
