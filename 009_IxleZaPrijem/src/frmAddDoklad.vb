@@ -614,6 +614,8 @@ NalezenoPokracuj:
                     Me.chkUseEDI.Checked = False
                     Exit Sub
                 End If
+            Else
+                Core.NETCore.UserInterface.UI.TaskHide()
             End If
         End If
     End Sub
