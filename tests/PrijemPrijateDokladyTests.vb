@@ -286,4 +286,51 @@ Public Class PrijemPrijateDokladyTests
         End Try
         Assert.Equal(12.5, CDbl(Value("SELECT Hmotnost_Brutto FROM DOKLADY WHERE ID=@ID", ID)))
     End Sub
+
+    ' Issue 113: Doklad.7.vb (right 242 on level 5), FS_Prejimka_CarKod.vb (OK before a scan).
+
+    ''' <summary>
+    ''' A user without right 242 who signs the received invoice's level 5 (Příjem na sklad) is told so,
+    ''' and nothing is taken into stock.
+    ''' </summary>
+    <Fact>
+    Public Sub PRIJEMKY_LevelFiveWithoutRight242TakesNothingIntoStock()
+        IDSkupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'LOZ-6205') SELECT SCOPE_IDENTITY()"))
+        Dim IDProdukt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, ID_Dodavatel) VALUES (2, " & IDSkupina & ", N'LOZ-6205', @ID) SELECT SCOPE_IDENTITY()", IDDodavatel))
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, IDDodavatel, IDDodavatel, 1, "FP-009-242", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, ID_Skupina, PrijmoutNaSklad, Mnozstvi_Prijem, Cena_MJ_Nakupni, Cena_Celkem_PoSleve) VALUES (@ID, 1, " & IDProdukt & ", " & IDSkupina & ", 1, 3, 95, 285)", ID)
+        Dim Texty = Dialogy(Sub() Core.NETCore.Doklady.Prijate.Doklad.GetNew.Open(ID),
+                            Sub(Editor)
+                                Dim Podpisy = Find(Of Core.ctlLevelLock2)(Editor, "CtlLevelLock21")
+                                Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", False, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+                                Try
+                                    Klik(Podpisy.Controls(0).Controls.OfType(Of Button).Single(Function(b) CInt(b.Tag) = 5))
+                                Finally
+                                    Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", True, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+                                End Try
+                                Klik(Find(Of Control)(Editor, "BtnStorno"))
+                            End Sub,
+                            Odpoved(DialogResult.OK))
+        Assert.Contains("(242)", Texty(1))
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Prijemky WHERE ID_Dodavatel=@ID", IDDodavatel)))
+    End Sub
+
+    ''' <summary>
+    ''' The barcode check-in (FS_Prejimka_CarKod) with OK pressed before any scan books nothing, not
+    ''' even onto a protocol line whose item has no supplier code.
+    ''' </summary>
+    <Fact>
+    Public Sub PrejimkaCarKod_OKBeforeAScanBooksNothing()
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, IDDodavatel, IDDodavatel, 1, "FP-009-CK", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        IDSkupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'LOZ-6206') SELECT SCOPE_IDENTITY()"))
+        Dim IDPolozka = CInt(Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, Cizi_Kod, Mnozstvi_Prijem) VALUES (@ID, 1, " & IDSkupina & ", N'', 4) SELECT SCOPE_IDENTITY()", ID))
+        Value("INSERT INTO DOKLADY_Prejimka (ID_Doklad, ID_Polozka, MJ_Fakturace, MJ_Dodano) VALUES (@ID, " & IDPolozka & ", 4, 0)", ID)
+        Using F As New FS_Prejimka_CarKod(ID, IDDodavatel, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Prejimka)
+            F.Show()
+            Application.DoEvents()
+            Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmMnozstviAdd").Value = 3
+            Klik(Find(Of Control)(F, "BtnOK"))
+        End Using
+        Assert.Equal(0.0, CDbl(Value("SELECT MJ_Dodano FROM DOKLADY_Prejimka WHERE ID_Doklad=@ID", ID)))
+    End Sub
 End Class
