@@ -119,4 +119,27 @@ Public Class ControlsTests
         End Using
         UI.MDIForm = Before
     End Sub
+
+    ' Issue 113: NForm.vb
+    ''' <summary>
+    ''' Ctrl+S confirms a dialog only while its accept button can be pressed: a document in a
+    ''' locked period or without the right disables or hides it.
+    ''' </summary>
+    <Fact>
+    Public Sub CtrlSSavesOnlyWhileTheAcceptButtonIsEnabled()
+        Using f As New NForm
+            Dim Saved As Integer = 0
+            AddHandler f.OnSaveForm, Sub() Saved += 1
+            f.AcceptButtonEnabled = False
+            f.Show()
+            Application.DoEvents()
+            Dim KeyDown = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            KeyDown.Invoke(f, {New KeyEventArgs(Keys.Control Or Keys.S)})
+            Assert.Equal(0, Saved)
+
+            f.AcceptButtonEnabled = True
+            KeyDown.Invoke(f, {New KeyEventArgs(Keys.Control Or Keys.S)})
+            Assert.Equal(1, Saved)
+        End Using
+    End Sub
 End Class
