@@ -286,7 +286,8 @@ Public Class IMDITabsControlerItem
     End Sub
 
     Private Sub IMDITabsControlerItem_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-
+        ' The shared style events would otherwise keep every closed group alive.
+        StyleControlEvents = Nothing
         Me.Controls.Remove(PGClosing)
         PGClosing.Dispose()
     End Sub
