@@ -160,48 +160,29 @@ Public Class IMDITabsSubControlerItem
     Private Sub PaintActive(ByVal pe As System.Windows.Forms.PaintEventArgs)
         ' Caps are 3 px wide and 33 px tall, with the texture between them. With width 150 and
         ' right padding 5, the right cap starts at x 142 and the fill covers x 3–141.
-        Dim bg As Image = My.Resources.S_zalozka_gray_background
-        Dim capLeft As Image = My.Resources.S_zalozka_gray_left
-        Dim capRight As Image = My.Resources.S_zalozka_gray_right
-        Dim tb As New TextureBrush(bg)
-        pe.Graphics.DrawImage(capLeft, 0, 0, 3, 33)
-        pe.Graphics.DrawImage(capRight, Me.Width - 3 - Me.Padding.Right, 0, 3, 33)
-        pe.Graphics.FillRectangle(tb, New Rectangle(New Point(3, 0), New Size(Me.Width - 6 - Me.Padding.Right, Me.Height)))
+        PaintBackground(pe, My.Resources.S_zalozka_gray_background, My.Resources.S_zalozka_gray_left, My.Resources.S_zalozka_gray_right)
         PaintText(pe, Color.Black)
         PaintCloseButton(pe, True)
-        tb.Dispose()
-        bg.Dispose()
-        capLeft.Dispose()
-        capRight.Dispose()
     End Sub
     Private Sub PaintInactive(ByVal pe As System.Windows.Forms.PaintEventArgs)
-        Dim bg As Image = My.Resources.S_zalozka_background
-        Dim capLeft As Image = My.Resources.S_zalozka_left
-        Dim capRight As Image = My.Resources.S_zalozka_right
-        Dim tb As New TextureBrush(bg)
-        pe.Graphics.DrawImage(capLeft, 0, 0, 3, 33)
-        pe.Graphics.DrawImage(capRight, Me.Width - 3 - Me.Padding.Right, 0, 3, 33)
-        pe.Graphics.FillRectangle(tb, New Rectangle(New Point(3, 0), New Size(Me.Width - 6 - Me.Padding.Right, Me.Height)))
+        PaintBackground(pe, My.Resources.S_zalozka_background, My.Resources.S_zalozka_left, My.Resources.S_zalozka_right)
         Dim border As New Pen(Color.FromArgb(150, 40, 20), 1)
         PaintText(pe, Color.White)
         PaintCloseButton(pe, False)
         border.Dispose()
-        tb.Dispose()
-        bg.Dispose()
-        capLeft.Dispose()
-        capRight.Dispose()
     End Sub
     Private Sub PaintHover(ByVal pe As System.Windows.Forms.PaintEventArgs)
-        Dim bg As Image = My.Resources.S_zalozka_hover_background
-        Dim capLeft As Image = My.Resources.S_zalozka_hover_left
-        Dim capRight As Image = My.Resources.S_zalozka_hover_right
-        Dim tb As New TextureBrush(bg)
-        pe.Graphics.DrawImage(capLeft, 0, 0, 3, 33)
-        pe.Graphics.DrawImage(capRight, Me.Width - 3 - Me.Padding.Right, 0, 3, 33)
-        pe.Graphics.FillRectangle(tb, New Rectangle(New Point(3, 0), New Size(Me.Width - 6 - Me.Padding.Right, Me.Height)))
+        PaintBackground(pe, My.Resources.S_zalozka_hover_background, My.Resources.S_zalozka_hover_left, My.Resources.S_zalozka_hover_right)
         PaintText(pe, Color.White)
         PaintCloseButton(pe, IsHoveredClose)
-        tb.Dispose()
+    End Sub
+    ''' <summary>Draws the two caps and the texture between them, then disposes the three images.</summary>
+    Private Sub PaintBackground(ByVal pe As System.Windows.Forms.PaintEventArgs, ByVal bg As Image, ByVal capLeft As Image, ByVal capRight As Image)
+        Using tb As New TextureBrush(bg)
+            pe.Graphics.DrawImage(capLeft, 0, 0, 3, 33)
+            pe.Graphics.DrawImage(capRight, Me.Width - 3 - Me.Padding.Right, 0, 3, 33)
+            pe.Graphics.FillRectangle(tb, New Rectangle(New Point(3, 0), New Size(Me.Width - 6 - Me.Padding.Right, Me.Height)))
+        End Using
         bg.Dispose()
         capLeft.Dispose()
         capRight.Dispose()
