@@ -4,12 +4,15 @@ Imports Core.NETCore.Doklady.Prijate.Enums
 Partial Public Class Polozka_Spotreba
     Inherits Ixleza.Controls.IForm
 
+    Private bUlozeno As Boolean
+
     ''' <summary>
     ''' Writes the dialog's values into the existing DOKLADY_Polozky row with ID iID. It never
     ''' inserts, so that row must already exist. Any exception is passed to the error handler, and
     ''' nothing is saved.
     ''' </summary>
     Private Sub Ulozit()
+        bUlozeno = False
         Dim cmd As New SqlClient.SqlCommand
         cmd.Connection = Core.NETCore.Database.Connection
 
@@ -72,21 +75,21 @@ Partial Public Class Polozka_Spotreba
                 sql &= "Mnozstvi_Prijem=" & Core.NETCore.Database.cSQLnum(Math.Abs(nmeMnozstvi.Value) * -1) & ", "
                 sql &= "ID_MJednotka=" & cboMJednotky.SelectedItem.DataValue & ", "
                 sql &= "Cena_MJ_Pult=0, "
-                sql &= "Cena_MJ=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, 2) & ", "
+                sql &= "Cena_MJ=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, UI.RoundDigits) & ", "
                 sql &= "Cena_MJ_Cizi=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ_Cizi.Value) * -1) & ", "
-                sql &= "Cena_Celkem=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * -1, 2) & ", "
+                sql &= "Cena_Celkem=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * -1, UI.RoundDigits) & ", "
                 sql &= "Cena_Celkem_Cizi=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem_Cizi.Value) * -1) & ", "
                 sql &= "Sleva_Procenta=0, "
                 sql &= "Sleva_Castka=0, "
                 sql &= "Sleva_Castka_Cizi=0, "
-                sql &= "Cena_MJ_PoSleve=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, 2) & ", "
+                sql &= "Cena_MJ_PoSleve=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, UI.RoundDigits) & ", "
                 sql &= "Cena_MJ_PoSleve_Cizi=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ_Cizi.Value) * -1) & ", "
-                sql &= "Cena_Celkem_PoSleve=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * -1, 2) & ", "
+                sql &= "Cena_Celkem_PoSleve=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * -1, UI.RoundDigits) & ", "
                 sql &= "Cena_Celkem_PoSleve_Cizi=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem_Cizi.Value) * -1) & ", "
-                sql &= "Cena_MJ_Nakupni=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, 2) & ", "
+                sql &= "Cena_MJ_Nakupni=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, UI.RoundDigits) & ", "
 
                 ' The VAT amount is negated as well, so gross 121 and net 100 are stored as -21.
-                sql &= "Cena_Celkem_DPH=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) * -1, 2) & ", "
+                sql &= "Cena_Celkem_DPH=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) * -1, UI.RoundDigits) & ", "
                 sql &= "Cena_Celkem_DPH_Cizi=" & Core.NETCore.Database.cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH_Cizi.Value - nm_Cena_Celkem_Cizi.Value) * -1) & ", "
 
 
@@ -113,6 +116,7 @@ Partial Public Class Polozka_Spotreba
 
             cmd.CommandText = sql
             cmd.ExecuteNonQuery()
+            bUlozeno = True
 
 
         Catch ex As Exception
@@ -179,6 +183,7 @@ Partial Public Class Polozka_Spotreba
         If DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If Not bUlozeno Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -187,6 +192,7 @@ Partial Public Class Polozka_Spotreba
         If DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() Then
                 Ulozit()
+                If Not bUlozeno Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
