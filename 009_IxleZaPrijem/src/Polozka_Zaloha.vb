@@ -32,6 +32,7 @@ Public Class Polozka_Zaloha
     Private iJeZahranicni As Boolean = False
     Private iJeDobropis As Boolean = False
     Private iDivide As Boolean = False
+    Private iUlozeniSelhalo As Boolean = False
 
     Public Sub New(ByVal ID As Integer, ByVal IDDoklad As Integer, ByVal Kurz As Double, ByVal IDMena As Integer, ByVal IDMenaCizi As Integer, ByVal IDKontakt As Integer, ByVal AddNewMode As Boolean, ByVal TypZobrazeni As TypZobrazeniPolozek, ByVal IsReadOnly As Boolean, ByVal IsReadOnlyMSg As String, ByVal ExRateDivide As Boolean)
 
@@ -163,8 +164,8 @@ Public Class Polozka_Zaloha
     End Sub
 
     ''' <summary>
-    ''' Overwrites the row with the dialog values. Errors are reported and not rethrown, so the
-    ''' caller cannot tell a failed save from a good one.
+    ''' Overwrites the row with the dialog values. Errors are reported and not rethrown; a failed
+    ''' save sets iUlozeniSelhalo so the caller can tell it from a good one.
     ''' </summary>
     Private Sub Ulozit()
 
@@ -172,6 +173,7 @@ Public Class Polozka_Zaloha
         cmd.Connection = Database.Connection
 
         Try
+            iUlozeniSelhalo = False
             Dim CommandText As String
 
             CommandText = "UPDATE DOKLADY_Polozky SET "
@@ -251,6 +253,7 @@ Public Class Polozka_Zaloha
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
+            iUlozeniSelhalo = True
         Finally
             Database.Close(cmd)
         End Try
@@ -338,8 +341,9 @@ Public Class Polozka_Zaloha
     Private Sub Add_Polozka_Zbozi_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() = True Then
-                ' The save result is not checked, so the dialog closes even if the update failed.
+                ' If the update failed, the close is cancelled and the dialog stays open.
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -348,6 +352,7 @@ Public Class Polozka_Zaloha
         If Me.DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() = True Then
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
 
             Else
                 e.Cancel = True
@@ -434,21 +439,21 @@ Public Class Polozka_Zaloha
             'sleva castkou
             nm_Sleva_Castka.Value = nm_Cena_Celkem.Value - nm_Cena_PoSleve.Value
 
-            ' Uses the same operator for each value of iDivide as Prepocet_Cizi does.
+            ' Uses the inverse operator for each value of iDivide to the one Prepocet_Cizi uses.
             If iDivide = False Then
 
-                nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value * iKurz
-                nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value * iKurz
-                nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value * iKurz
-                nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value * iKurz
-                nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value * iKurz
-
-            Else
                 nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value / iKurz
                 nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value / iKurz
                 nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value / iKurz
                 nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value / iKurz
                 nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value / iKurz
+
+            Else
+                nm_Cena_MJ_Cizi.Value = nm_Cena_MJ.Value * iKurz
+                nm_Cena_Celkem_Cizi.Value = nm_Cena_Celkem.Value * iKurz
+                nm_Sleva_Castka_Cizi.Value = nm_Sleva_Castka.Value * iKurz
+                nm_Cena_MJ_PoSleve_Cizi.Value = nm_Cena_MJ_PoSleve.Value * iKurz
+                nm_Cena_PoSleve_Cizi.Value = nm_Cena_PoSleve.Value * iKurz
             End If
 
         Catch
