@@ -160,7 +160,7 @@ Partial Public Class Polozka_Zbozi
             optMinusem.Enabled = False
 
             ' Both the home and foreign currency editors are locked, so no price can be changed
-            ' from either side. nm_Cena_PoSleve_SDPH_Cizi is not set here.
+            ' from either side, including nm_Cena_PoSleve_SDPH_Cizi.
             nm_Cena_Celkem.ReadOnly = True
             nm_Cena_Celkem_Cizi.ReadOnly = True
             nm_Cena_MJ.ReadOnly = True
@@ -170,6 +170,7 @@ Partial Public Class Polozka_Zbozi
             nm_Cena_PoSleve.ReadOnly = True
             nm_Cena_PoSleve_Cizi.ReadOnly = True
             nm_Cena_PoSleve_SDPH.ReadOnly = True
+            nm_Cena_PoSleve_SDPH_Cizi.ReadOnly = True
             nm_Sleva_Castka.ReadOnly = True
             nm_Sleva_Castka_Cizi.ReadOnly = True
             nm_Sleva_Procenta.ReadOnly = True
