@@ -47,7 +47,7 @@ Partial Public Class Polozka_ZboziSN
                 Dim DT As DateTime = Core.DateTime.ServerDateTime.ServerDate
                 ' DateSerial carries overflowing months and days into the next month or year,
                 ' so month 10 plus 5 months gives March of the following year.
-                Me.txtZarukaDo.Text = Format(DateSerial(CInt(DT.Year + Val(Rd.Item("Zaruka_Roky") & "")), CInt(DT.Month + Val(Rd.Item("Zaruka_Mesice") & "")), CInt(DT.Day + Val(Rd.Item("Zaruka_Roky") & ""))), "dd.MM.yyyy")
+                Me.txtZarukaDo.Text = Format(DateSerial(CInt(DT.Year + Val(Rd.Item("Zaruka_Roky") & "")), CInt(DT.Month + Val(Rd.Item("Zaruka_Mesice") & "")), CInt(DT.Day + Val(Rd.Item("Zaruka_Dny") & ""))), "dd.MM.yyyy")
             End If
         Catch ex As Exception
             Call Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
