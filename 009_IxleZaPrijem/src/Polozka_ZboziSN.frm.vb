@@ -87,21 +87,21 @@ Partial Public Class Polozka_ZboziSN
                 ' Quantity is negated here, so sums over the document subtract returned items.
                 SQL = SQL & "Mnozstvi_Prijem=" & cSQLnum(Math.Abs(Me.nmeMnozstvi.Value) * -1) & ", "                                                                'v případě vratky je mnozstvi ulozeno jako zaporne
                 SQL = SQL & "Cena_MJ_Pult=" & cSQLnum(0) & ", "
-                SQL = SQL & "Cena_MJ=" & cSQLnum(Math.Abs(Me.nm_Cena_MJ.Value) * -1, 2) & ", "                          'mas. cena v zakladní měně, přijatá celková
+                SQL = SQL & "Cena_MJ=" & cSQLnum(Math.Abs(Me.nm_Cena_MJ.Value) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "                          'mas. cena v zakladní měně, přijatá celková
                 SQL = SQL & "Cena_MJ_Cizi=" & cSQLnum(Math.Abs(Me.nm_Cena_MJ_Cizi.Value) * -1) & ", "                          'mas. cena v cizí měně, přijatá celková
-                SQL = SQL & "Cena_Celkem=" & cSQLnum(Math.Abs(Me.nm_Cena_Celkem.Value) * -1, 2) & ", "                        'cena celkem bez daně v zakladní měně
+                SQL = SQL & "Cena_Celkem=" & cSQLnum(Math.Abs(Me.nm_Cena_Celkem.Value) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "                        'cena celkem bez daně v zakladní měně
                 SQL = SQL & "Cena_Celkem_Cizi=" & cSQLnum(Math.Abs(Me.nm_Cena_Celkem_Cizi.Value) * -1) & ", "                 'cena celkem bez daně v cizí měně
                 SQL = SQL & "Sleva_Procenta=" & cSQLnum(Me.nm_Sleva_Procenta.Value) & ", "
 
-                SQL = SQL & "Sleva_Castka=" & cSQLnum(Math.Abs(Me.nm_Sleva_Castka.Value) * -1, 2) & ", "                        'sleva v zakladní měně
+                SQL = SQL & "Sleva_Castka=" & cSQLnum(Math.Abs(Me.nm_Sleva_Castka.Value) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "                        'sleva v zakladní měně
                 SQL = SQL & "Sleva_Castka_Cizi=" & cSQLnum(Math.Abs(Me.nm_Sleva_Castka_Cizi.Value) * -1) & ", "                 'sleva v cizí měně
-                SQL = SQL & "Cena_MJ_PoSleve=" & cSQLnum(Math.Abs(Me.nm_Cena_MJ_PoSleve.Value) * -1, 2) & ", "                 'cena MJ konečná po slevě
+                SQL = SQL & "Cena_MJ_PoSleve=" & cSQLnum(Math.Abs(Me.nm_Cena_MJ_PoSleve.Value) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "                 'cena MJ konečná po slevě
                 SQL = SQL & "Cena_MJ_PoSleve_Cizi=" & cSQLnum(Math.Abs(Me.nm_Cena_MJ_PoSleve_Cizi.Value) * -1) & ", "          'cena MJ konečná po slevě
-                SQL = SQL & "Cena_Celkem_PoSleve=" & cSQLnum(Math.Abs(Me.nm_Cena_PoSleve.Value) * -1, 2) & ", "               'cena konečná celkem po slevě
+                SQL = SQL & "Cena_Celkem_PoSleve=" & cSQLnum(Math.Abs(Me.nm_Cena_PoSleve.Value) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "               'cena konečná celkem po slevě
                 SQL = SQL & "Cena_Celkem_PoSleve_Cizi=" & cSQLnum(Math.Abs(Me.nm_Cena_PoSleve_Cizi.Value) * -1) & ", "        'cena konečná celkem po slevě
 
-                SQL = SQL & "Cena_MJ_DPH=" & cSQLnum(Math.Abs((Me.nm_Cena_PoSleve_SDPH.Value - Me.nm_Cena_PoSleve.Value) / Me.nmeMnozstvi.Value) * -1, 2) & ", "
-                SQL = SQL & "Cena_Celkem_DPH=" & cSQLnum(Math.Abs(Me.nm_Cena_PoSleve_SDPH.Value - Me.nm_Cena_PoSleve.Value) * -1, 2) & ", "
+                SQL = SQL & "Cena_MJ_DPH=" & cSQLnum(Math.Abs((Me.nm_Cena_PoSleve_SDPH.Value - Me.nm_Cena_PoSleve.Value) / Me.nmeMnozstvi.Value) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
+                SQL = SQL & "Cena_Celkem_DPH=" & cSQLnum(Math.Abs(Me.nm_Cena_PoSleve_SDPH.Value - Me.nm_Cena_PoSleve.Value) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 SQL = SQL & "Cena_Celkem_DPH_Cizi=" & cSQLnum(Math.Abs(Me.nm_Cena_PoSleve_SDPH_Cizi.Value - Me.nm_Cena_PoSleve_Cizi.Value) * -1) & ", "
 
                 SQL = SQL & "Cena_Naklady=" & cSQLnum(Math.Abs(Me.nmPriplatky.Value) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
