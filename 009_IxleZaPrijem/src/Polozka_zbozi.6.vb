@@ -68,7 +68,9 @@ Partial Public Class Polozka_Zbozi
            ' The margin is a percentage on the unit purchase price after discount. For example, a
            ' unit price of 100 with a 25 % margin gives a counter price of 100 * (1 + 25 / 100) =
            ' 125.
-           Dim dNewMarze As Double = cSysnum(InputBox("Zadejte marži %", "Zadání marži %", Me.lblMarze.Text))
+           Dim sNewMarze As String = InputBox("Zadejte marži %", "Zadání marži %", Me.lblMarze.Text)
+           If sNewMarze = "" Then Exit Sub
+           Dim dNewMarze As Double = cSysnum(sNewMarze)
 
            ' The product ID is looked up for every margin entry, but only the branch without the
            ' customer's global pricing policy uses it.
@@ -179,7 +181,9 @@ Partial Public Class Polozka_Zbozi
 
            Select Case e.KeyCode
                Case Keys.F6
-                   Dim dNewMarze As Double = cSysnum(InputBox("Zadejte marži %", "Zadání marži %", Me.lblMarze.Text))
+                   Dim sNewMarze As String = InputBox("Zadejte marži %", "Zadání marži %", Me.lblMarze.Text)
+                   If sNewMarze = "" Then Exit Sub
+                   Dim dNewMarze As Double = cSysnum(sNewMarze)
 
                    Dim iIDProdukt = Core.NETCore.Produkty.Produkt.GetID(CtlProductGroup1.IDSkupina, iIDKontakt, True)
 
