@@ -273,7 +273,7 @@ Public Class Prijem_Chyby
                 ' 150 gives 100 / 200 * 50 = 25. Any failure here, including a null or zero list
                 ' price, is swallowed, so the cell keeps the 0.0 from the query and the rest of
                 ' the row formatting still runs.
-                e.Row.Cells("Cena_Rozdil_Procenta ").Value = 100 / e.Row.Cells("Cena_Cenik").Value * (e.Row.Cells("Cena_Cenik").Value - e.Row.Cells("Cena_Fakturace").Value)
+                e.Row.Cells("Cena_Rozdil_Procenta").Value = 100 / e.Row.Cells("Cena_Cenik").Value * (e.Row.Cells("Cena_Cenik").Value - e.Row.Cells("Cena_Fakturace").Value)
             Catch
             End Try
 
