@@ -682,7 +682,9 @@ SELECT       DOKLADY_Prejimka.ID,
             Case "ToBasket"
                 ' Passes the stored ID_Produkt (the group ID) of the first selected row
                 ' unchanged.
-                NETCore.Manager.Manager.GetInterface.AddItemByProduct(CInt(Grd.Selected.Rows.Item(0).Cells("ID_Produkt").Value))
+                If Grd.Selected.Rows.Count > 0 AndAlso Grd.Selected.Rows(0).Band.Index = 0 Then
+                    NETCore.Manager.Manager.GetInterface.AddItemByProduct(CInt(Grd.Selected.Rows.Item(0).Cells("ID_Produkt").Value))
+                End If
         End Select
     End Sub
 
@@ -831,7 +833,7 @@ SELECT       DOKLADY_Prejimka.ID,
                                     ' printed. It is dropped when it equals the group code
                                     ' after trimming, so the same code is not printed twice.
                                     If Core.NETCore.Partneri.Partner.TisknoutCiziKodNaSkladovyStitek(iIDDodavatel) = True Then
-                                        Obsah.KodCizi = Grd.Selected.Rows(i).Cells("Cizi_Kod").Value
+                                        Obsah.KodCizi = Grd.Selected.Rows(i).Cells("Cizi_Kod").Value & ""
                                     Else
                                         Obsah.KodCizi = ""
                                     End If
@@ -966,7 +968,7 @@ SELECT       DOKLADY_Prejimka.ID,
                 End Try
             End If
 
-            If MsgboxTranslated(Translator.LocalizedString(899), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
+            If MsgboxTranslated("Opravdu si přejete smazat vybrané řádky?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
 
                 Try
                     For Each ID As Integer In Grd.SelectedIDs
