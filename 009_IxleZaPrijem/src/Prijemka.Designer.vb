@@ -296,8 +296,8 @@ Partial Class Prijemka
         Me.ILabel1.Name = "ILabel1"
         Me.ILabel1.Size = New System.Drawing.Size(114, 16)
         Me.ILabel1.TabIndex = 287
-        Me.ILabel1.Tag = "<LS:1380#>"
-        Me.ILabel1.Text = "Druh příjmu :"
+        Me.ILabel1.Tag = ""
+        Me.ILabel1.Text = "Poznámka :"
         '
         'ICaptionEditForm1
         '
