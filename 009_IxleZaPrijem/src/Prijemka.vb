@@ -147,21 +147,23 @@ Public Class Prijemka
 
             objSQL.ExecuteNonQuery()
 
+            ' Logs only when the receipt already had a type and the type changed, because a missing
+            ' ID_DruhPrijmu reads as 0 and skips this. Old and new types are logged as display
+            ' texts, starting from the value read in Nacist and kept current after each save.
+            Dim iNovyDruh As Integer = CInt(CboDruhPrijmu.SelectedItem.DataValue)
+            If iIDDruhPrijmu <> 0 AndAlso iIDDruhPrijmu <> iNovyDruh Then
+                'pokud již byl druh příjmu zadán
+                Using l As New Logger(iID, Core.NETCore.ChangeLog.Enums.RecordTypes.Prijemka)
+                    l.Add(Core.NETCore.ChangeLog.Enums.RecordChangeValueType.DruhPrijmu, GetKindFromIDKind(iIDDruhPrijmu), GetKindFromIDKind(iNovyDruh), "Změna druhu příjemky")
+                    l.SaveLog()
+                End Using
+            End If
+            iIDDruhPrijmu = iNovyDruh
+
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         Finally
             Core.NETCore.Database.Close(objSQL)
-
-            ' Logs only when the receipt already had a type at load, because a missing
-            ' ID_DruhPrijmu reads as 0 and skips this. Old and new types are logged as display
-            ' texts, starting from the value read in Nacist.
-            If iIDDruhPrijmu <> 0 Then
-                'pokud již byl druh příjmu zadán
-                Using l As New Logger(iID, Core.NETCore.ChangeLog.Enums.RecordTypes.Prijemka)
-                    l.Add(Core.NETCore.ChangeLog.Enums.RecordChangeValueType.DruhPrijmu, GetKindFromIDKind(iIDDruhPrijmu), GetKindFromIDKind(CboDruhPrijmu.SelectedItem.DataValue), "Změna druhu příjemky")
-                    l.SaveLog()
-                End Using
-            End If
         End Try
     End Sub
 
