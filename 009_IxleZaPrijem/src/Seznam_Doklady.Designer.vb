@@ -391,7 +391,7 @@ Partial Class Seznam_Doklady
         Appearance16.Image = My.Resources.Resources.Printer_16
         ButtonTool37.SharedPropsInternal.AppearancesSmall.Appearance = Appearance16
         ButtonTool37.SharedPropsInternal.Caption = "Hromadný tisk"
-        ButtonTool37.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlR
+        ButtonTool37.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.None
         Appearance17.Image = My.Resources.Resources._New
         ButtonTool38.SharedPropsInternal.AppearancesSmall.Appearance = Appearance17
         ButtonTool38.SharedPropsInternal.Caption = "Moto-Profil Sp. z o.o."
