@@ -598,6 +598,7 @@ Public Class Seznam_Doklady
             UltraToolbarsManager1.Tools("mn_Uhrady").SharedProps.Enabled = False
             UltraToolbarsManager1.Tools("CompareOrders").SharedProps.Enabled = False
             UltraToolbarsManager1.Tools("Copy").SharedProps.Enabled = False
+            UltraToolbarsManager1.Tools("Uhradit").SharedProps.Enabled = False
         End If
     End Sub
 
@@ -618,7 +619,7 @@ Public Class Seznam_Doklady
                     Core.NETCore.Doklady.Prijate.Doklad.GetNew.Open(CInt(Val(Grd.Selected.Rows(0).Cells("ID").Value)), Core.NETCore.Doklady.Prijate.Enums.OpenType.Normal)
 
                 Case "Export"
-                    If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(Core.NETCore.Users.Enums.AccessRight.XX_Export_Prijate) Then Exit Sub
+                    If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(Core.NETCore.Users.Enums.AccessRight.XX_Export_Prijate) Then Exit Select
                     Core.NETCore.Exporting.DataExporter.ExportGrid(Grd)
 
 
@@ -813,10 +814,10 @@ Public Class Seznam_Doklady
                     ' before any document is touched.
                     If Not Core.CurrentConnection.mdCurrent.User.IsSupervisor Then
                         Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1333), MsgBoxStyle.Information, Nothing, "")
-                        Exit Sub
+                        Exit Select
                     End If
 
-                    If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1334) & vbNewLine & Translator.LocalizedString(1335), MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
+                    If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1334) & vbNewLine & Translator.LocalizedString(1335), MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Select
 
                     ' Documents are re-posted one by one, with progress reported per row.
                     For i As Integer = 0 To Grd.Selected.Rows.Count - 1
@@ -833,7 +834,7 @@ Public Class Seznam_Doklady
                     ' Marking as paid is limited to supervisors.
                     If Not Core.CurrentConnection.mdCurrent.User.IsSupervisor Then
                         Ixleza.Controls.UI.MsgboxTranslated("K tomuto je potřeba oprávnění SUPERVISOR.", MsgBoxStyle.OkOnly, Nothing, "")
-                        Exit Sub
+                        Exit Select
                     End If
                     System.Windows.Forms.Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor
