@@ -196,7 +196,7 @@ Partial Class Seznam_Doklady_DodaciListy
         Appearance11.Image = My.Resources.Printer_16
         ButtonTool30.SharedPropsInternal.AppearancesSmall.Appearance = Appearance11
         ButtonTool30.SharedPropsInternal.Caption = "Hromadný tisk"
-        ButtonTool30.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlR
+        ButtonTool30.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.None
         LabelTool2.SharedPropsInternal.Spring = True
         Appearance12.Image = My.Resources._New
         ButtonTool31.SharedPropsInternal.AppearancesSmall.Appearance = Appearance12
