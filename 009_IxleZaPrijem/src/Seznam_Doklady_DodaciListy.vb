@@ -375,6 +375,7 @@ Public Class Seznam_Doklady_DodaciListy
             UltraToolbarsManager1.Tools("Edit").SharedProps.Enabled = False
             UltraToolbarsManager1.Tools("Delete").SharedProps.Enabled = False
             UltraToolbarsManager1.Tools("CompareOrders").SharedProps.Enabled = False
+            UltraToolbarsManager1.Tools("mnVyuctovani").SharedProps.Enabled = False
         End If
     End Sub
 #End Region
@@ -414,13 +415,15 @@ Public Class Seznam_Doklady_DodaciListy
 
                     ' Each selected note is deleted on its own. The list reloads only if at least
                     ' one delete returned True.
-                    For Each Row As UltraGridRow In Grd.Selected.Rows
-                        If NETCore.Doklady.Prijate.DodaciList.Delete(Row.Cells("ID").Value) Then Deleted = True
-                    Next
-
-                    If Deleted Then
-                        Nacist()
-                    End If
+                    Try
+                        For Each Row As UltraGridRow In Grd.Selected.Rows
+                            If NETCore.Doklady.Prijate.DodaciList.Delete(Row.Cells("ID").Value) Then Deleted = True
+                        Next
+                    Finally
+                        If Deleted Then
+                            Nacist()
+                        End If
+                    End Try
 
                 Case "Aktualizovat"
                     Nacist()
@@ -550,6 +553,7 @@ Public Class Seznam_Doklady_DodaciListy
 
             End Select
         Catch expE As Exception
+            NETCore.UI.ErrorHandler.HandleErr(expE, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
