@@ -445,7 +445,7 @@ Public Class Seznam_Doklady_Zalohy
 
     ''' <summary>
     ''' Every action works on the first selected row. Any error, including having no selection, is
-    ''' swallowed by the empty Catch.
+    ''' reported by the error handler.
     ''' </summary>
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
 
@@ -487,7 +487,9 @@ Public Class Seznam_Doklady_Zalohy
 
             End Select
 
-        Catch : End Try
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        End Try
     End Sub
 
     ''' <summary>
