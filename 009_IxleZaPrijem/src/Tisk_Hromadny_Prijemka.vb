@@ -22,6 +22,9 @@ Public Class Tisk_Hromadny_Prijemka
     Private aktualniFaktura As String
     Private vybranaFaktura As String
     Private iTypID As TypID
+    Private tiskDokument As Object
+    Private tiskTiskarna As Object
+    Private tiskKopie As Object
     Dim PrijemkyCol As New Collection
     Dim FakturyCol As New List(Of String)
 
@@ -59,6 +62,9 @@ Public Class Tisk_Hromadny_Prijemka
     Public Sub Print()
         ' RunWorkerAsync throws if the worker is still busy. TiskSestavy disables BtnTisk before
         ' this call.
+        tiskDokument = Me.CboDokument.SelectedItem.DataValue
+        tiskTiskarna = Me.CboTiskarna.SelectedItem.DataValue
+        tiskKopie = Me.nm_Kopie.Value
         bg.RunWorkerAsync(Me.FakturyCol)
     End Sub
 
@@ -69,14 +75,16 @@ Public Class Tisk_Hromadny_Prijemka
     Private Sub BtnNahled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNahled.Click
         ' Preview shows only the first receipt of the selected row. PrijemkyCol is filled on
         ' selection change.
+        If Me.PrijemkyCol.Count = 0 Then Exit Sub
         Printing.Print.NahledTisk(Me.CboDokument.SelectedItem.DataValue, Me.PrijemkyCol.Item(1), "", "", "", "", Me.CboTiskarna.SelectedItem.DisplayText, Printing.Enums.QryType.ID, "Skladova prijemka")
     End Sub
 
     Private Sub lwFaktury_ItemSelectionChanged(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinListView.ItemSelectionChangedEventArgs) Handles lvFaktury.ItemSelectionChanged
         PrijemkyCol.Clear()
+        If e.SelectedItems.Count = 0 Then Exit Sub
         Select Case iTypID
             Case TypID.Prijemka
-                PrijemkyCol.Add(Me.ID)
+                PrijemkyCol.Add(CInt(e.SelectedItems.Last.Key))
             Case TypID.Faktura
                 ' The lookup replaces the collection, so the Clear above matters only for the
                 ' Prijemka case.
@@ -125,6 +133,7 @@ Public Class Tisk_Hromadny_Prijemka
         ' * 100 / PocetPolozek. With 4 documents, kroky is 0.04 and the second document reports
         ' 50. With an empty list the loop never runs, so no division happens.
         Dim kroky As Double = PocetPolozek / 100
+        Dim PrijemkyCol As New Collection
         For Each ID As String In CType(e.Argument, List(Of String))
             AktualniPolozka += 1
             ' ProgressChanged reads this field on the UI thread to find the list row whose key
@@ -133,7 +142,7 @@ Public Class Tisk_Hromadny_Prijemka
             PrijemkyCol.Clear()
             Select Case iTypID
                 Case TypID.Prijemka
-                    PrijemkyCol.Add(Me.ID)
+                    PrijemkyCol.Add(CInt(ID))
                 Case TypID.Faktura
                     PrijemkyCol = NETCore.Doklady.Prijate.Doklad.GetListPrijemky(ID)
                 Case TypID.DodaciList
@@ -152,7 +161,7 @@ Public Class Tisk_Hromadny_Prijemka
                 If Not bg.CancellationPending Then
                     bg.ReportProgress(CInt(AktualniPolozka / kroky), "Tisk faktury " & AktualniPolozka & " z " & PocetPolozek)
 
-                    Printing.Print.Print(Me.CboDokument.SelectedItem.DataValue, Translator.LocalizedString(1406), Me.PrijemkyCol.Item(i), , , , , CurrentConnection.mdCurrent.User.UserName, Me.CboTiskarna.SelectedItem.DataValue, Me.nm_Kopie.Value)
+                    Printing.Print.Print(tiskDokument, Translator.LocalizedString(1406), PrijemkyCol.Item(i), , , , , CurrentConnection.mdCurrent.User.UserName, tiskTiskarna, tiskKopie)
                     ' ProgressChanged matches "Vytisknuto" and "Dokončeno" by their exact text, so
                     ' both strings must stay identical in both places.
                     bg.ReportProgress(100, "Vytisknuto")
