@@ -51,7 +51,11 @@ Public Class Tisk_PrejimProtokol
     End Sub
 
     Private Sub BtnTisk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTisk.Click
-        Print()
+        Try
+            Print()
+        Catch
+            UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+        End Try
     End Sub
 
     Private Sub CboDokument_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboDokument.ValueChanged
@@ -82,7 +86,7 @@ Public Class Tisk_PrejimProtokol
             'schodny k HLAVICCE... Zmena jen jmeno formulare a ID dokladu
             Dim sSelection As String = "{Print_PrejimaciProtokol.ID_Doklad} = " & iIDDoklad & " and {SKLAD_Karty.ID_Sklad} = " & iIDSklad & " "
             ' Preview passes the printer's display text, while Print passes its data value. Errors
-            ' are shown to the user, but Print has no such handler.
+            ' are shown to the user; Print has no such handler itself, its button click does.
             Core.Printing.Print.NahledTisk(CboDokument.SelectedItem.DataValue, sSelection, "", "", "", "", CboTiskarna.SelectedItem.DisplayText, Core.Printing.Enums.QryType.View, "Přejímací protokol")
         Catch
             UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
