@@ -23,9 +23,10 @@ Public Class Tools_ZmenaKurzuDPH
 
 #Region "DATA"
     Private Sub Nacist()
+        Dim dr As SqlClient.SqlDataReader = Nothing
         Try
             Dim cmd As New SqlClient.SqlCommand("SELECT Kurz_DPH,ID_Mena_Cizi FROM DOKLADY with (nolock) WHERE ID=" & iIDDoklad, NETCore.Database.Connection)
-            Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
+            dr = cmd.ExecuteReader
             ' With no row for this ID, both rate editors and the currency list stay unfilled.
             If dr.Read Then
                 ' Appending "" turns a DBNull column into an empty string before conversion.
@@ -36,6 +37,8 @@ Public Class Tools_ZmenaKurzuDPH
             NETCore.Database.Close(dr, cmd)
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
         End Try
     End Sub
 
