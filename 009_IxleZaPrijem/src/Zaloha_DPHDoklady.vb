@@ -187,6 +187,9 @@ Public Class Zaloha_DPHDoklady
             rowElement = CType(element.GetAncestor(GetType(RowUIElement)), RowUIElement)
             If rowElement Is Nothing Then Exit Sub 'element is not a row , maybe a group
         End If
+        grid.Selected.Rows.Clear()
+        rowElement.Row.Selected = True
+        Set_Tlacitka()
         Edit()
     End Sub
 
