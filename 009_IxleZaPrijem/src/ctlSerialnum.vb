@@ -170,6 +170,7 @@ Public Class ctlSerialNum
         Else
             Nacist()
         End If
+        frmTMP.Dispose()
         ' Raised even when the dialog is cancelled. The count comes from the database for the
         ' whole line, not from the grid, so the search filter does not reduce it.
         RaiseEvent OnSNChange(GetItemsCount())
@@ -194,6 +195,7 @@ Public Class ctlSerialNum
             Nacist()
             AddBarCode()
         End If
+        frmTMP.Dispose()
         Nacist()
         RaiseEvent OnSNChange(GetItemsCount())
     End Sub
@@ -211,6 +213,7 @@ Public Class ctlSerialNum
         If frmTMP.ShowDialog = Windows.Forms.DialogResult.OK Then
             Nacist()
         End If
+        frmTMP.Dispose()
         RaiseEvent OnSNChange(GetItemsCount())
     End Sub
 
@@ -230,7 +233,9 @@ Public Class ctlSerialNum
                 Nacist()
 
             End If
-        Catch
+            frmTMP.Dispose()
+        Catch ex As Exception
+            UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
         RaiseEvent OnSNChange(GetItemsCount())
     End Sub
