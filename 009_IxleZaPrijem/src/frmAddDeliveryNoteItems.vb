@@ -281,6 +281,7 @@ Public Class frmAddDeliveryNoteItems
     ''' </summary>
     Private Sub CheckDeliveryNotes(ByVal IDDelivery As Integer)
         lstDodListy.Items(IDDelivery.ToString).CheckState = AreAllItemsChecked(IDDelivery)
+        ApplyCheckColors(lstDodListy.Items(IDDelivery.ToString))
     End Sub
 
     ''' <summary>
@@ -326,9 +327,23 @@ Public Class frmAddDeliveryNoteItems
                 Else
                     item.CheckState = CheckState.Unchecked
                 End If
+                ApplyCheckColors(item)
 
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Colours an item from its check state; anything other than Unchecked is drawn as selected.
+    ''' </summary>
+    Private Sub ApplyCheckColors(ByVal item As Infragistics.Win.UltraWinListView.UltraListViewItem)
+        If item.CheckState = CheckState.Unchecked Then
+            item.Appearance.BackColor = Color.White
+            item.Appearance.ForeColor = Color.Black
+        Else
+            item.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(141, Byte), Integer))
+            item.Appearance.ForeColor = Color.White
+        End If
     End Sub
 
 
