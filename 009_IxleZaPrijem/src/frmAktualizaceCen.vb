@@ -85,6 +85,7 @@ Public Class frmAktualizaceCen
             Dim oCommand As New SqlClient.SqlCommand("SELECT * FROM DOKLADY_Polozky WHERE ID=@ID", NETCore.Database.Connection)
             oCommand.Parameters.AddWithValue("@ID", iID)
             Dim oRead As SqlClient.SqlDataReader = oCommand.ExecuteReader
+            Try
 
             ' An ID with no matching row is skipped silently.
             If oRead.Read Then
@@ -193,7 +194,9 @@ Public Class frmAktualizaceCen
 
             End If
 
-            Core.NETCore.Database.Close(oRead, oCommand)
+            Finally
+               Core.NETCore.Database.Close(oRead, oCommand)
+            End Try
          Next
 
       Catch ex As Exception
