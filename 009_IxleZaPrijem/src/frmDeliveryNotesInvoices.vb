@@ -4,12 +4,15 @@ Public Class frmDeliveryNotesInvoices
     Public Event OnLoadItems(ByVal Items As Integer)
     Public Event OdEdit()
     ''' <summary>
-    ''' Loading runs inside the constructor, so the first OnLoadItems is raised before any caller
-    ''' can attach a handler.
+    ''' Loading runs when the form loads, so a caller can attach an OnLoadItems handler after
+    ''' construction.
     ''' </summary>
     Public Sub New(ByVal IDDodaciList As Integer)
         InitializeComponent()
         iIDDodaciList = IDDodaciList
+    End Sub
+
+    Private Sub frmDeliveryNotesInvoices_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Nacist()
     End Sub
 
