@@ -69,6 +69,10 @@ Public Class frmFastAdd
                     ' Quantity is booked in the group's base unit, the one shown in lblMJ. The
                     ' entered price is passed for both price arguments.
                     Core.NETCore.Warehouse.Prijemka.CreateItem(iIDPrij, iIDProdukt, iIDKarta, iMJ, CDbl(nmPozadavek.Value), "Fast add items", CDbl(nmCena.Value), CDbl(nmCena.Value), 0)
+                Else
+                    Ixleza.Controls.UI.MsgboxTranslated("Příjemku se nepodařilo vytvořit.", MsgBoxStyle.Information, Nothing, "")
+                    Me.DialogResult = Windows.Forms.DialogResult.None
+                    e.Cancel = True
                 End If
             Else
                 ' The close is cancelled and DialogResult is reset so the dialog does not stay
@@ -99,6 +103,10 @@ Public Class frmFastAdd
 
             ' This needs a rule selected in cboRefCena. The checkbox applies the selected rule
             ' even when the card has another one set.
+            If cboRefCena.SelectedItem Is Nothing Then
+                Ixleza.Controls.UI.MsgboxTranslated("Vyberte pravidlo referenční ceny.", MsgBoxStyle.Information, Nothing, "")
+                Exit Sub
+            End If
             nmCena.Value = Nakupni.Skupinove.GetRCPrice(iIDSkupina, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo().IDSklad, CInt(cboRefCena.SelectedItem.DataValue), chkVzdyPravidlem.Checked, Core.Shared.NETCore.Ceny.Enums.RefferencePriceLevel.SkupinovaCena)
         Else
             Ixleza.Controls.UI.MsgboxTranslated("Pokud není nalezena karta, nelze určit nákupní/referenční cenu.", MsgBoxStyle.Information, Nothing, "")
