@@ -27,7 +27,7 @@ Public Class FrmPrevodChyb
         Me.Test_Neobjednane()
         Me.Test_Poskozene()
 
-        If CboPoskozene.Enabled = False And CboNeobjednane.Enabled = False And CboNedodane.Enabled = False Then
+        If chkPoskozene.Enabled = False And chkNeobjednane.Enabled = False And chkNedodane.Enabled = False Then
             Me.BtnOK.Enabled = False
         End If
 
@@ -235,7 +235,7 @@ Public Class FrmPrevodChyb
                 "           DOKLADY_Polozky with (nolock) ON DOKLADY_Prejimka.ID_Polozka=DOKLADY_Polozky.ID" & _
                 " WHERE      DOKLADY_Polozky.PrijmutoNaSklad=1 AND isnull(DOKLADY_Prejimka.Prevedeno_C,0)=0 AND " & _
                 "           isnull(DOKLADY_Prejimka.MJ_RozdilObjednavka,0.0) > 0.0 AND " & _
-                "           ID_SkladKarta>0 AND " & _
+                "           ID_SkladKarta>0 AND isnull(DOKLADY_Prejimka.Ignorovat_C,0)=0 AND " & _
                 "           DOKLADY_Prejimka.ID_Doklad=" & iIDDoklad, Database.Connection)
 
         iCelkem = Val(SQL_Command.ExecuteScalar & "")
