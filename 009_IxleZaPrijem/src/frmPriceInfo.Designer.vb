@@ -934,8 +934,8 @@ Partial Class frmPriceInfo
         Me.Label11.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Label11.Size = New System.Drawing.Size(541, 18)
         Me.Label11.TabIndex = 313
-        Me.Label11.Tag = "<LS:1011#>"
-        Me.Label11.Text = "Rozpis DPH :"
+        Me.Label11.Tag = "<LS:1012#>"
+        Me.Label11.Text = "Rozpis DPH v cizí měně :"
         '
         'Dph1
         '
@@ -964,8 +964,8 @@ Partial Class frmPriceInfo
         Me.Label12.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Label12.Size = New System.Drawing.Size(541, 18)
         Me.Label12.TabIndex = 315
-        Me.Label12.Tag = "<LS:1012#>"
-        Me.Label12.Text = "Rozpis DPH v cizí měně :"
+        Me.Label12.Tag = "<LS:1011#>"
+        Me.Label12.Text = "Rozpis DPH :"
         '
         'UltraTabPageControl3
         '
