@@ -121,7 +121,11 @@ Public Class frmPriceInfo
                 ' When no row has this ID, the dialog reports it and closes with Cancel.
                 Ixleza.Controls.UI.MsgboxTranslated(LocalizedString(916), MsgBoxStyle.Information, Nothing, "")
                 Me.DialogResult = Windows.Forms.DialogResult.Cancel
-                Me.Close()
+                If Me.IsHandleCreated Then
+                    Me.Close()
+                Else
+                    AddHandler Me.Load, Sub(s As Object, ev As EventArgs) Me.Close()
+                End If
             End If
         Catch ex As Exception
             ' Errors are reported here and not rethrown, so the cursor is still reset below.
