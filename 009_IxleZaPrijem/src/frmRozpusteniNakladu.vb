@@ -152,7 +152,7 @@ Public Class frmRozpusteniNakladu
                                   "                   Cena_Celkem_PoSleve= Cena_Celkem_PoSleve + (Cena_Celkem_PoSleve / 100 * " & Core.NETCore.Database.cSQLnum(nmProcento.Value, 6, 0) & "), " & _
                                   "                   Cena_MJ_Nakupni= Cena_MJ_Nakupni + (Cena_MJ_Nakupni / 100 * " & Core.NETCore.Database.cSQLnum(nmProcento.Value, 6, 0) & ") , " & _
                                   "                   Cena_MJ_Skladova= Cena_MJ_Skladova + (Cena_MJ_Skladova / 100 * " & Core.NETCore.Database.cSQLnum(nmProcento.Value, 6, 0) & ") , " & _
-                                  "                   Cena_MJ_DPH= (Cena_MJ_DPH / Mnozstvi_Prijem) + ((Cena_MJ_DPH / Mnozstvi_Prijem) / 100  * " & Core.NETCore.Database.cSQLnum(nmProcento.Value, 6, 0) & ") , " & _
+                                  "                   Cena_MJ_DPH= Cena_MJ_DPH + (Cena_MJ_DPH / 100 * " & Core.NETCore.Database.cSQLnum(nmProcento.Value, 6, 0) & ") , " & _
                                   "                   Cena_Celkem_DPH= Cena_Celkem_DPH + (Cena_Celkem_DPH / 100 * " & Core.NETCore.Database.cSQLnum(nmProcento.Value, 6, 0) & ") , " & _
                                   "                   " & _
                                   "                   Cena_MJ_Cizi= Cena_MJ_Cizi + (Cena_MJ_Cizi / 100 * " & Core.NETCore.Database.cSQLnum(nmProcento.Value, 6, 0) & ") , " & _
@@ -246,6 +246,9 @@ Public Class frmRozpusteniNakladu
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            Core.NETCore.Database.Close(Sql)
         End Try
     End Sub
 
