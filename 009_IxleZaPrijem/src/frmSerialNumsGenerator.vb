@@ -151,7 +151,7 @@ Public Class frmSerialNumsGenerator
         Dim Data As SqlDataReader = Nothing
         Try
             ' Only serial numbers on this supplier's products count as existing.
-            Cmd.CommandText = "SELECT count(ID) as cid from (SELECT DOKLADY_Polozky_SerNum.* FROM DOKLADY_Polozky_SerNum JOIN SKLAD_Produkty ON DOKLADY_Polozky_SerNum.ID_Produkt=SKLAD_Produkty.ID WHERE SKLAD_Produkty.ID_Dodavatel=" & iIDDodavatel & ") DOKLADY_Polozky_SerNum where Cislo like @Cislo "
+            Cmd.CommandText = "SELECT count(ID) as cid from (SELECT DOKLADY_Polozky_SerNum.* FROM DOKLADY_Polozky_SerNum JOIN SKLAD_Produkty ON DOKLADY_Polozky_SerNum.ID_Produkt=SKLAD_Produkty.ID WHERE SKLAD_Produkty.ID_Dodavatel=" & iIDDodavatel & ") DOKLADY_Polozky_SerNum where Cislo = @Cislo "
             Cmd.Parameters.AddWithValue("@Cislo", Cislo)
             Data = Cmd.ExecuteReader
             If Data.Read Then
