@@ -80,6 +80,7 @@ Public Class frmValidacePolozek
             "            DOKLADY_Polozky.ID_DodaciList, " & _
             "            DOKLADY_Polozky.ID_Prijemka, " & _
             "            DOKLADY_Polozky.ID_Produkt, " & _
+            "            DOKLADY_Polozky.ID_Skupina, " & _
             "            DOKLADY_Polozky.ID_SkladKarta, " & _
             "            DOKLADY_Polozky.ID_DruhPohybu , " & _
             "            DOKLADY_Polozky.ID_MJednotka, " & _
@@ -188,6 +189,8 @@ Public Class frmValidacePolozek
 
                 lstItem.SubItems("Podskupina").Value = Trim(dr("PPodskupina") & "")
 
+                lstItem.Tag = CInt(Val(dr("ID_Skupina") & ""))
+
                 ' Appending "" turns DBNull into an empty string before conversion.
                 Dim iMnozstvi As Double = Core.NETCore.Database.cSysnum(dr("Mnozstvi_Prijem") & "")
 
@@ -204,7 +207,7 @@ Public Class frmValidacePolozek
                 ' Margin is the markup over the purchase price. For example, NC 80 and MOC 100
                 ' give 100 / 80 * 20 = 25.00. The Format call rounds the result to two decimals
                 ' before it is stored back as a Double.
-                iMarze = Format(100 / iNC * (oCena.CenaPultova - iNC), "#0.00")
+                If iNC <> 0 Then iMarze = Format(100 / iNC * (oCena.CenaPultova - iNC), "#0.00")
 
 
                 lstItem.SubItems("Marze").Value = Format(iMarze, "# ### ##0.00")
@@ -265,7 +268,8 @@ Public Class frmValidacePolozek
     Private Sub lstValidace_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstValidace.DoubleClick
 
         'Nacist polozku do editace
-        Core.NETCore.Produkty.Skupina.GetNew.Open(lstValidace.SelectedItems.Item(0).SubItems("ID_Skupina").Value)
+        If lstValidace.SelectedItems.Count = 0 Then Exit Sub
+        Core.NETCore.Produkty.Skupina.GetNew.Open(lstValidace.SelectedItems.Item(0).Tag)
 
 
     End Sub
