@@ -253,7 +253,7 @@ Public Class ctlRoutePlanCustomers
     ''' <summary>
     ''' Edit and Delete read Selected.Rows(0), so they are enabled only while a row is selected.
     ''' SharedProps are shared by every instance of a tool key, so this covers both the toolbar and
-    ''' the context menu. Only grid key and mouse events call this.
+    ''' the context menu. Grid key and mouse events and the Delete and Refresh tools call this.
     ''' </summary>
     Private Sub Set_Tlacitka()
 
@@ -277,7 +277,7 @@ Public Class ctlRoutePlanCustomers
     End Sub
 
     ''' <summary>
-    ''' Errors from any tool action are swallowed without a message.
+    ''' Errors from any tool action are reported through ErrorHandler.
     ''' </summary>
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
         Try
@@ -300,6 +300,7 @@ Public Class ctlRoutePlanCustomers
                             ' suppresses the grid's own prompt, since the user already confirmed
                             ' above.
                             Grd.Selected.Rows(0).Delete(False)
+                            Set_Tlacitka()
                         Case Partner.DeleteResponse.DeleteError
                             Ixleza.Controls.UI.MsgboxTranslated(Ixleza.Controls.TSaver.TranslateObject(MethodBase.GetCurrentMethod.Name, "_Error", "Při odstranění záznamu došlo k chybě."), MsgBoxStyle.Information, Nothing, "")
                         Case Partner.DeleteResponse.UndeletableVazby
@@ -319,9 +320,10 @@ Public Class ctlRoutePlanCustomers
                 Case "Refresh"
                     ' Reloading applies the current iIDStav and iIDPravniForma filters again.
                     Nacist()
+                    Set_Tlacitka()
             End Select
         Catch ex As Exception
-
+            ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
 
 
@@ -344,11 +346,11 @@ Public Class ctlRoutePlanCustomers
 
         Try
 
-            ' The record opened is the first selected row. Errors are swallowed.
+            ' The record opened is the first selected row. Errors are reported through ErrorHandler.
             Partner.GetNew.Open(Val(Grd.Selected.Rows(0).Cells("ID").Value))
 
         Catch ex As Exception
-
+            ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
