@@ -71,7 +71,7 @@ Public Class ctlRoutePreview
 
             ' TypeName
             With .Columns("TypeName")
-                .Header.Caption = "Odběratel"
+                .Header.Caption = "Typ"
             End With
 
             ' PartnerName
