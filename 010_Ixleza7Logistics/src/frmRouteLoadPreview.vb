@@ -254,13 +254,11 @@ Public Class frmRouteLoadPreview
                 ' With no selection, -1 is passed so the statistics panel is loaded without a
                 ' route.
                 Me.CtlRouteStat1.Nacist(-1, Me.TimeOffset)
-                If Me.IxleZaGrid1.SelectedValue("Key").Length > 0 Then
-                    Me.CtlRoutePreview1.Nacist(Nothing)
-
-                End If
+                Me.CtlRoutePreview1.Nacist(Nothing)
             End If
 
-        Catch
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
