@@ -18,24 +18,31 @@ Public Class Address
         Dim n As XmlElement = doc.CreateElement("Name")
         ' Each value goes into a CDATA section with every "]]>" removed, because that sequence
         ' would end the section early. A property set to Nothing throws at Replace.
-        n.InnerXml = "<![CDATA[" & Name.Replace("]]>", "") & "]]>"
+        n.InnerXml = "<![CDATA[" & StripCDataEnd(Name) & "]]>"
         root.AppendChild(n)
 
         n = doc.CreateElement("City")
-        n.InnerXml = "<![CDATA[" & City.Replace("]]>", "") & "]]>"
+        n.InnerXml = "<![CDATA[" & StripCDataEnd(City) & "]]>"
         root.AppendChild(n)
 
         n = doc.CreateElement("Street")
-        n.InnerXml = "<![CDATA[" & Street.Replace("]]>", "") & "]]>"
+        n.InnerXml = "<![CDATA[" & StripCDataEnd(Street) & "]]>"
         root.AppendChild(n)
 
         n = doc.CreateElement("Zip")
-        n.InnerXml = "<![CDATA[" & Zip.Replace("]]>", "") & "]]>"
+        n.InnerXml = "<![CDATA[" & StripCDataEnd(Zip) & "]]>"
         root.AppendChild(n)
 
         root.AppendChild(Country.ToXml("Country", doc))
 
         Return root
+    End Function
+
+    Private Shared Function StripCDataEnd(ByVal value As String) As String
+        Do While value.Contains("]]>")
+            value = value.Replace("]]>", "")
+        Loop
+        Return value
     End Function
 
 End Class
