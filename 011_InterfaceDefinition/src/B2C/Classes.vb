@@ -104,7 +104,7 @@ Namespace B2C
                 elN.InnerXml = Me.Transports(i).ID
                 elTransport.AppendChild(elN)
                 elN = doc.CreateElement("Name")
-                elN.InnerXml = Me.Transports(i).Nazev
+                elN.InnerText = Me.Transports(i).Nazev
                 elTransport.AppendChild(elN)
                 el_transports.AppendChild(elTransport)
 
