@@ -697,7 +697,9 @@ Public Class UI
             Dim Res As Date = New Date
             Try
                 ' A NULL MappingsDate fails the conversion to Date and lands in the inner Catch.
-                Res = Sql.ExecuteScalar()
+                Dim Value As Object = Sql.ExecuteScalar()
+                If Value Is Nothing Then Return NullDate
+                Res = Value
                 ' Milliseconds are dropped so this value matches a date that has passed through
                 ' the MappingsDate attribute text, which holds whole seconds only. For example,
                 ' 10:15:30.487 becomes 10:15:30. Comparing against the untruncated value would
