@@ -45,9 +45,9 @@ Namespace ClassesWS
             DateCanceled = date_canceled
             IDTask = id_task
             TDateCreated = tdate_created
-            TState = tstate
-            TisRead = tisread
-            TNote = tnote
+            Me.TState = tstate
+            Me.TisRead = tisread
+            Me.TNote = tnote
         End Sub
         <DataMember()> _
         Public IDEvent As Integer
