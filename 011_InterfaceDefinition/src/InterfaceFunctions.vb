@@ -227,7 +227,7 @@ Public Class InterfaceFunctions
                     SEOTitle += words(i) & " "
                 End If
             Next
-            SEOTitle = SEOTitle.Remove(SEOTitle.Length - 1, 1)
+            If SEOTitle.Length > 0 Then SEOTitle = SEOTitle.Remove(SEOTitle.Length - 1, 1)
         End If
         urlReplaceTitle = SEOTitle.Replace(" ", "-")
         seoUrl = "/" + folderPart.ToLower() + "/" + urlReplaceTitle
