@@ -102,7 +102,7 @@ Namespace RALMETEC
         End Sub
         Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
             Get
-                Return iList.Item(position)
+                Return iList.Item(position + 1)
             End Get
         End Property
         Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
@@ -173,7 +173,7 @@ Namespace RALMETEC
         End Sub
         Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
             Get
-                Return iList.Item(position)
+                Return iList.Item(position + 1)
             End Get
         End Property
         Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
@@ -354,7 +354,7 @@ Namespace RALMETEC
         End Sub
         Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
             Get
-                Return iList.Item(position)
+                Return iList.Item(position + 1)
             End Get
         End Property
         Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
