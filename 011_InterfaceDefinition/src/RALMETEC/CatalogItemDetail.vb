@@ -266,7 +266,7 @@ Namespace RALMETEC
         For Each predpoklad As Double In Me.Sklady.Values
           Dispozice += predpoklad
         Next
-        Return (Dispozice + Me.Sklad_Dodavatel_Dispozice) > 0
+        Return Dispozice + Me.Sklad_Dodavatel_Dispozice
       End Get
     End Property
 
@@ -542,6 +542,9 @@ Namespace RALMETEC
         End If
 
         'Stav DS skladu
+        If userStockViewType = Enums.StockViewTypes.UseGlobalSetting Then
+          userStockViewType = globalStockViewType
+        End If
         Select Case userStockViewType
 
           Case Enums.StockViewTypes.NumberTo10
