@@ -268,7 +268,7 @@ Namespace RALMETEC
 
     Public ReadOnly Property CenaProdejni2_SDPH() As Double
         Get
-            Return Math.Round(CenaProdejni2 * (1 + DPHSazba / 100), 2)
+            Return Math.Round(CenaProdejni2 * (1 + DPHSazba / 100), CurrencyDigits)
         End Get
     End Property
 
