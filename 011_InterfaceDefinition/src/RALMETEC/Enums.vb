@@ -397,7 +397,7 @@ End Class
         ' A non-empty Seo takes priority over Url and always gets a leading slash. For example,
         ' Seo "brakes" gives "/brakes", Seo "/brakes" stays as is, and an empty Seo falls back to
         ' Url unchanged.
-        Url.InnerXml = "<![CDATA[" & IIf(String.IsNullOrEmpty(Me.Seo), Me.Url, IIf(Me.Seo.StartsWith("/"), Me.Seo, "/" + Me.Seo)).Replace("]]>", "") & "]]>"
+        Url.InnerXml = "<![CDATA[" & If(String.IsNullOrEmpty(Me.Seo), Me.Url, If(Me.Seo.StartsWith("/"), Me.Seo, "/" + Me.Seo)).Replace("]]>", "") & "]]>"
         Node.AppendChild(Url)
 
         Dim Image As System.Xml.XmlElement = doc.CreateElement("Image")
