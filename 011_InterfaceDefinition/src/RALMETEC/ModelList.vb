@@ -244,8 +244,8 @@ Public Class ModelItem
         Me.ModelName = modelName
         Me.DateFromToStr = dateFromTo
         Me.ImageUrl = imageUrl
-        Me.DateFrom = DateFromString(Me.DateFrom)
-        Me.DateTo = DateFromString(Me.DateTo)
+        Me.DateFrom = New Date
+        Me.DateTo = New Date
     End Sub
     '-----------------------------------------------------------------------------
 End Class
