@@ -78,14 +78,14 @@ Public Class CrossItemList
         End Get
     End Property
 
-    Private position As Integer = 1
+    Private position As Integer = 0
     Public Function MoveNext() As Boolean Implements System.Collections.IEnumerator.MoveNext
         position += 1
-        Return (position < iList.Count)
+        Return (position <= iList.Count)
     End Function
 
     Public Sub Reset() Implements System.Collections.IEnumerator.Reset
-        position = -1
+        position = 0
     End Sub
 
     Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
