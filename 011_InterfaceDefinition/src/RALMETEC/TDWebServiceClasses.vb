@@ -648,7 +648,7 @@ Namespace RALMETEC
         Implements System.Collections.IEnumerable, System.Collections.IEnumerator
         Private iList As New Collection
         Private iListGroups As New Collection
-        Private position As Integer = 1
+        Private position As Integer = 0
 
         Public Sub Add(ByVal Item As SortimentGroupSelectorListItem)
             ' The item ID is the Collection key, so a repeated ID keeps the first item added.
@@ -727,10 +727,10 @@ Namespace RALMETEC
 
         Public Function MoveNext() As Boolean Implements System.Collections.IEnumerator.MoveNext
             position = position + 1
-            Return position < iList.Count
+            Return position <= iList.Count
         End Function
         Public Sub Reset() Implements System.Collections.IEnumerator.Reset
-            position = -1
+            position = 0
         End Sub
 
         Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
