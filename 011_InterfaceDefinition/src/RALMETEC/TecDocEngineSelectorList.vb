@@ -49,9 +49,8 @@ Public Class TecDocEngineSelectorList
         End If
 
         Dim StrArr() As String
-        ' This overload splits the EngineName argument as passed, before trimming, while the
-        ' item's Group splits the trimmed name.
-        StrArr = Split(EngineName, " ")
+        ' This overload splits the item's trimmed name, as the item's Group does.
+        StrArr = Split(Item.EngineName, " ")
         If (StrArr.Length > 0) Then
             If Not (iListGroups.Contains(StrArr(0).ToString)) Then
                 iListGroups.Add(StrArr(0).ToString, StrArr(0).ToString)
@@ -115,8 +114,8 @@ Public Class TecDocEngineSelectorList
             For I As Integer = 1 To Count()
 
 
-                ' Matches with = against the first word of the item's trimmed name.
-                If Me.Item(I).Group = GroupTitle Then
+                ' Matches, ignoring case as the group keys do, against the first word of the item's trimmed name.
+                If String.Compare(Me.Item(I).Group, GroupTitle, True) = 0 Then
 
                     OutItem.Add(Me.Item(I))
 
@@ -135,15 +134,15 @@ Public Class TecDocEngineSelectorList
 
     End Property
     '' ----------------------------------------------------------------------------------------------------                
-    Dim position As Integer = 1
+    Dim position As Integer = 0
     '' ----------------------------------------------------------------------------------------------------                
     Public Function MoveNext() As Boolean Implements System.Collections.IEnumerator.MoveNext
         position += 1
-        Return (position < iList.Count)
+        Return (position <= iList.Count)
     End Function
     '' ----------------------------------------------------------------------------------------------------                
     Public Sub Reset() Implements System.Collections.IEnumerator.Reset
-        position = -1
+        position = 0
   
     End Sub
     '' ----------------------------------------------------------------------------------------------------                
