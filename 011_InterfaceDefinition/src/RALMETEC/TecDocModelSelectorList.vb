@@ -42,9 +42,8 @@ Public Class TecDocModelSelectorList
         End If
 
         Dim StrArr() As String
-        ' This overload splits the ModelName argument as passed, before trimming, while the item's
-        ' Group splits the trimmed name.
-        StrArr = Split(ModelName, " ")
+        ' Like the item's Group, this overload splits the trimmed name.
+        StrArr = Split(Item.ModelName, " ")
         If (StrArr.Length > 0) Then
             If Not (iListGroups.Contains(StrArr(0).ToString)) Then
                 iListGroups.Add(StrArr(0).ToString, StrArr(0).ToString)
@@ -61,7 +60,7 @@ Public Class TecDocModelSelectorList
         End If
 
         Dim StrArr() As String
-        StrArr = Split(ModelName, " ")
+        StrArr = Split(Item.ModelName, " ")
         If (StrArr.Length > 0) Then
             If Not (iListGroups.Contains(StrArr(0).ToString)) Then
                 iListGroups.Add(StrArr(0).ToString, StrArr(0).ToString)
@@ -121,8 +120,8 @@ Public Class TecDocModelSelectorList
             ' models, in their order in this list.
             For I As Integer = 1 To Count()
 
-                ' Matches with = against the first word of the item's trimmed name.
-                If Me.Item(I).Group = GroupTitle Then
+                ' Matches without case against the first word of the item's trimmed name.
+                If String.Equals(Me.Item(I).Group, GroupTitle, StringComparison.OrdinalIgnoreCase) Then
 
                     ' Add gives each item a new GUID key in the result list. The objects
                     ' themselves are shared, not copied.
@@ -148,12 +147,12 @@ Public Class TecDocModelSelectorList
     '' ----------------------------------------------------------------------------------------------------                
     Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
         Get
-            Return iList.Item(_pos)
+            Return iList.Item(_pos + 1)
         End Get
     End Property
     '' ----------------------------------------------------------------------------------------------------                
     Public Function MoveNext() As Boolean Implements System.Collections.IEnumerator.MoveNext
-        If _pos < iList.Count Then
+        If _pos + 1 < iList.Count Then
             _pos += 1
             Return True
         End If
