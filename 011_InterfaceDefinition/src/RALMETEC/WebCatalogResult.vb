@@ -1093,7 +1093,7 @@ Namespace RALMETEC
               End If
 
             Case WebCatalogItemSortMode.Nazev
-              TmpList.Add(codePriority & itemCode & Replace(Item.Name(cf.InformationSourcePriorityBrands), " ", "") & "___" & Item.ID, Item.ID)
+              TmpList.Add(codePriority & itemCode & Replace(Item.Name(cf.InformationSourcePriorityNames), " ", "") & "___" & Item.ID, Item.ID)
 
             Case WebCatalogItemSortMode.CenaVzestupne
               ' The zero-price test always reads CenaProdejni, even when moc sorts by CenaPultova.
@@ -1147,9 +1147,11 @@ Namespace RALMETEC
         Dim OldidxText As String = ""
         Dim SortedList As New Generic.Dictionary(Of String, WebCatalogItem)
 
-        ' Rebuilds the dictionary in key order. Item(), Page and ToB2CXml walk the dictionary's
-        ' values in this stored order.
-        For Each idxText As String In TmpList.Keys
+        ' Rebuilds the dictionary in key order, reversed for Descending. Item(), Page and ToB2CXml
+        ' walk the dictionary's values in this stored order.
+        Dim SortedKeys As New List(Of String)(TmpList.Keys)
+        If Order = WebCatalogItemSortOrder.Descending Then SortedKeys.Reverse()
+        For Each idxText As String In SortedKeys
           If Order = WebCatalogItemSortOrder.Ascending Then
             ' ItemByID looks up the current iList by Item.ID. This needs iList to be keyed by
             ' Item.ID, as FilterReset and FilterApply leave it.
