@@ -139,8 +139,8 @@ Public Class SearchHistoryItem
                            , ByVal SystemNumber As String _
                            , ByVal IDSPZ As Integer)
 
-        ' ID and Datum have no parameter here, so these lines read the item's own properties. ID
-        ' stays -1, and Datum stays the default date, which FormattedDatum shows as 01.01.0001.
+        ' ID has no parameter here, so this line reads the item's own property and ID stays -1.
+        ' The entry is stamped with the current time.
         iID = ID
         iDescription = Description
         iType = Type
@@ -150,7 +150,7 @@ Public Class SearchHistoryItem
         iCarEngineID = CarEngineID
         iTecDocNumber = TecDocNumber
         iSystemNumber = SystemNumber
-        iDatum = Datum
+        iDatum = Now
         iIDSPZ = IDSPZ
         iValid = True
     End Sub
@@ -748,13 +748,14 @@ End Class
             ' once.
             Dim txt As String = spz.Replace(" ", "").Replace("-", "")
             Dim FilterdList As New SpzList
-            For Each Item As EnhancedInfo_SPZ_ListItem In Me.Values
+            For Each Entry As KeyValuePair(Of Integer, EnhancedInfo_SPZ_ListItem) In Me
+                Dim Item As EnhancedInfo_SPZ_ListItem = Entry.Value
                 If InStr(Item.SPZ.Replace(" ", "").Replace("-", ""), txt, CompareMethod.Text) _
                     Or InStr(Item.Description.Replace(" ", "").Replace("-", ""), txt, CompareMethod.Text) _
                     Or InStr(Item.VIN.Replace(" ", "").Replace("-", ""), txt, CompareMethod.Text) Then
-                    ' The result is keyed by the item's ID, not by the source key. Two source
-                    ' entries with the same item ID make Add throw.
-                    FilterdList.Add(Item.ID, Item)
+                    ' The result is keyed by the source key, so every match is kept even when
+                    ' two items share the same item ID.
+                    FilterdList.Add(Entry.Key, Item)
                 End If
             Next
 
