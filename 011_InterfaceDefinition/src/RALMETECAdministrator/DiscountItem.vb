@@ -67,6 +67,7 @@ Public Class DiscountItem
         Public Sub New(ByVal id As Integer, ByVal level As InterfaceDefinition.Produkty.Enums.UrovenSkladu, ByVal path As String, ByVal discount As Double)
             _ID = id
             _level = level
+            _Type = level
             _Path = path
             _Discount = discount
         End Sub
