@@ -188,7 +188,9 @@ Namespace RALMETECBasket
       Get
         Dim iczList As New sys.Collections.Generic.List(Of BasketItem)
         For Each ii As BasketItem In iList.Values
-          iczList.AddRange(iList.Values)
+          If ii.AkcniBonus Then
+            iczList.Add(ii)
+          End If
         Next
         Return iczList
       End Get
