@@ -12,7 +12,7 @@ Public Class DeliveryNoteList
 
     ''' <summary>
     ''' XmlDocument.Load errors here, such as a missing file or malformed XML, are raised before the
-    ''' guarded overload runs, so they reach the caller. Errors inside note data do not.
+    ''' guarded overload runs, so they reach the caller. Errors inside note data reach it as well.
     ''' </summary>
     Public Sub LoadFromXML_Ixleza(ByVal XMLFile As String)
         Dim XMLDoc As New XmlDocument
@@ -28,10 +28,10 @@ Public Class DeliveryNoteList
     ''' </summary>
     ''' <param name="x">Zdrojový XMLDocument</param>
     Public Sub LoadFromXML_Ixleza(ByVal x As XmlDocument)
-        ' Any exception in this block ends the load without being reported. The list then keeps
-        ' only the notes fully read before the failing one. The note being read is dropped with
-        ' all its items, because it is added only at the end of its loop. The method returns
-        ' normally, so a partial list looks the same to the caller as a complete one.
+        ' Any exception in this block ends the load and is passed on to the caller. The list then
+        ' keeps only the notes fully read before the failing one. The note being read is dropped
+        ' with all its items, because it is added only at the end of its loop. The caller
+        ' therefore can tell a partial list from a complete one.
         Try
             ' The list is cleared before anything is read. Earlier contents are gone even when the
             ' document holds no notes or parsing stops on the first one.
@@ -173,6 +173,7 @@ Public Class DeliveryNoteList
                 i = i + 1
             Loop
         Catch
+            Throw
         End Try
     End Sub
 
@@ -598,10 +599,10 @@ Public Class DeliveryNoteList
                         Dim xITEMS_per As XmlElement
                         xITEMS_per = rspData.CreateElement("CENA_KS")
                         ' The unit price is derived from the line total with VAT rather than read
-                        ' from UnitPriceAfterDiscountWithVAT, so it always matches CENA_CELKEM
-                        ' divided by the quantity. For example, a total of 121 at quantity 4 gives
+                        ' from UnitPriceAfterDiscountWithVAT, so it matches CENA_CELKEM divided by
+                        ' a non-zero quantity. For example, a total of 121 at quantity 4 gives
                         ' 30.25. The text conversion follows the same culture rules as CENA_MC.
-                        xITEMS_per.InnerText = Math.Round(dni.TotalPriceAfterDiscountWithVAT / dni.Quantity, 2)
+                        xITEMS_per.InnerText = If(dni.Quantity <> 0, Math.Round(dni.TotalPriceAfterDiscountWithVAT / dni.Quantity, 2), Math.Round(dni.UnitPriceAfterDiscountWithVAT, 2))
                         xITEM.AppendChild(xITEMS_per)
 
                         Dim xITEMS_TP As XmlElement
@@ -752,7 +753,7 @@ Public Class DeliveryNoteList
 
                         Dim xITEMS_per As XmlElement
                         xITEMS_per = rspData.CreateElement("CENA_KS")
-                        xITEMS_per.InnerText = Math.Round(dni.TotalPriceAfterDiscountWithVAT / dni.Quantity, 2)
+                        xITEMS_per.InnerText = If(dni.Quantity <> 0, Math.Round(dni.TotalPriceAfterDiscountWithVAT / dni.Quantity, 2), Math.Round(dni.UnitPriceAfterDiscountWithVAT, 2))
                         xITEM.AppendChild(xITEMS_per)
 
                         Dim xITEMS_TP As XmlElement
