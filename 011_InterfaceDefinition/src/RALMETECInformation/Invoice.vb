@@ -871,7 +871,7 @@ Namespace RALMETECInformation
                         ' end of the doc - doesn't matter.
                     Else
                         ' Shoda: Code = GroupKey; Name = Text.
-                        sb.AppendLine(String.Format("{0};{1};{2};{3};{4}", it.GroupKey, it.Mark, it.Text, it.Quantity, Math.Round(it.UnitPriceAfterDiscount, 2)))
+                        sb.AppendLine(String.Format("{0};{1};{2};{3};{4}", it.GroupKey, it.Mark, Replace(it.Text, ";", ","), it.Quantity, Math.Round(it.UnitPriceAfterDiscount, 2)))
                     End If
                 Next
                 Return sb.ToString()
