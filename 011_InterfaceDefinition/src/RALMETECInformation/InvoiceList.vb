@@ -17,7 +17,7 @@ Namespace RALMETECInformation
 
             Dim XMLDoc As New Xml.XmlDocument
             ' Load sits outside any Try, so a missing file or malformed XML throws to the caller.
-            ' Errors in the content are swallowed by the overload below.
+            ' Errors in the content are rethrown to the caller by the overload below.
             XMLDoc.Load(XMLFile)
             Me.LoadFromXML_Ixleza(XMLDoc)
 
@@ -25,9 +25,9 @@ Namespace RALMETECInformation
 
         ''' <summary>
         ''' Replaces the list with the invoices found under /Ixleza.XMLService/Invoice. Any
-        ''' exception ends the load without an error reaching the caller. This includes non-numeric
-        ''' text in an ID attribute. Invoices added before the exception stay in the list, and the
-        ''' failing invoice is dropped. A document with another root name yields an empty list.
+        ''' exception ends the load and is rethrown to the caller. This includes non-numeric
+        ''' text in an ID attribute. The list is then left empty, as ImportEDI expects after a
+        ''' failed load. A document with another root name yields an empty list.
         ''' </summary>
         Public Sub LoadFromXML_Ixleza(ByVal x As Xml.XmlDocument)
             Try
@@ -250,8 +250,8 @@ Namespace RALMETECInformation
                         If x.SelectNodes("/Ixleza.XMLService/Invoice").Item(i).SelectNodes("InvoiceItems/Item").Item(ii).Attributes("VAT") IsNot Nothing Then f_VAT = InterfaceFunctions.cSysnum(x.SelectNodes("/Ixleza.XMLService/Invoice").Item(i).SelectNodes("InvoiceItems/Item").Item(ii).Attributes("VAT").Value)
 
                         ' Items are keyed "KEY_" plus the ItemID, e.g. ItemID 17 gives "KEY_17".
-                        ' Every item without an ItemID attribute gets "KEY_-1".
-                        newInvoice.Items.Add("KEY_" & f_ItemID, _
+                        ' An item without an ItemID attribute gets "KEY_-1_" plus its position.
+                        newInvoice.Items.Add("KEY_" & f_ItemID & IIf(f_ItemID = -1, "_" & ii, ""), _
                             New InvoiceItem( _
                             f_ItemID, _
                             f_ItemTypeID, _
@@ -282,7 +282,9 @@ Namespace RALMETECInformation
 
                     i += 1
                 End While
-            Catch
+            Catch ex As Exception
+                Me.Clear()
+                Throw
             End Try
         End Sub
 
@@ -463,6 +465,10 @@ Namespace RALMETECInformation
                         Xntp_Attrib.Value = Trim(oInvo.InvoiceType)
                         NodeInvoice.Attributes.Append(Xntp_Attrib)
 
+                        Xntp_Attrib = xmlDoc.CreateAttribute("PaymentTypeID")
+                        Xntp_Attrib.Value = Trim(oInvo.PaymentTypeID)
+                        NodeInvoice.Attributes.Append(Xntp_Attrib)
+
                         Xntp_Attrib = xmlDoc.CreateAttribute("PaymentType")
                         Xntp_Attrib.Value = Trim(oInvo.PaymentType)
                         NodeInvoice.Attributes.Append(Xntp_Attrib)
@@ -619,11 +625,11 @@ Namespace RALMETECInformation
 
                                 Xntp_Attrib = xmlDoc.CreateAttribute("OrderNumber_Internal")
                                 Xntp_Attrib.Value = Trim(.OrderNumber_Internal)
-                                NodeInvoice.Attributes.Append(Xntp_Attrib)
+                                NodeItem.Attributes.Append(Xntp_Attrib)
 
                                 Xntp_Attrib = xmlDoc.CreateAttribute("OrderNumber_Customer")
                                 Xntp_Attrib.Value = Trim(.OrderNumber_Customer)
-                                NodeInvoice.Attributes.Append(Xntp_Attrib)
+                                NodeItem.Attributes.Append(Xntp_Attrib)
                             End With
 
                         Next
@@ -655,10 +661,9 @@ Namespace RALMETECInformation
                         Next
 
                     Next
-                    ' Return sits inside the Count check, so with no invoices the function ends
-                    ' without it and returns Nothing.
-                    Return xmlDoc
                 End If
+                ' With no invoices the document holds only the declaration and the root.
+                Return xmlDoc
             Catch ex As Exception
                 Throw ex
             Finally
@@ -749,7 +754,7 @@ Namespace RALMETECInformation
                         PolozkyNodeElement = xmlDoc.CreateElement("POLOZKY")
                         FNodeElement.AppendChild(PolozkyNodeElement)
 
-                        Dim Pos As Integer
+                        Dim Pos As Integer = 1
                         For Each OItem As InvoiceItem In oInvo.Items.Values
                             With OItem
                                 Dim PolozkaElement As XmlElement
@@ -765,6 +770,7 @@ Namespace RALMETECInformation
                                 PoziceElement = xmlDoc.CreateElement("POZICE")
                                 PoziceElement.InnerText = Pos
                                 PolozkaElement.AppendChild(PoziceElement)
+                                Pos += 1
 
                                 Dim VyrobekIDElement As XmlElement
                                 VyrobekIDElement = xmlDoc.CreateElement("VYROBEK_ID")
