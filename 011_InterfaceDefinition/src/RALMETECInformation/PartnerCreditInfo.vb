@@ -58,12 +58,14 @@ Public Class PartnerCreditInfo
         Get
             ' CreditTotal 200000 and debts 50000+30000+20000 give 50. CInt rounds half to even, so
             ' 12.5 gives 12.
+            If CreditTotal = 0 Then Return 0
             Return CInt(Val(100 / CreditTotal * (iDebtsBefore + iDebtsAfter + iDebstWOInvoice)))
         End Get
     End Property
     Public ReadOnly Property PercentageDebtsAfter() As Integer
         Get
             ' Only DebtsAfter against CreditAfter: 25000 of 100000 gives 25.
+            If iCreditAfter = 0 Then Return 0
             Return CInt(Val(100 / iCreditAfter * iDebtsAfter))
         End Get
     End Property
