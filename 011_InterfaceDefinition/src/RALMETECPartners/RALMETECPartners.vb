@@ -122,6 +122,7 @@ Namespace RALMETECPartners
   ''' Holds four age buckets for one Currency value; the amounts are never converted, so each
   ''' currency needs its own item.
   ''' </summary>
+  <Serializable()> _
   Public Class PartnerDebtItem
     Public Property LessThan30Days As Double = CDbl(0)
     Public Property LessThan90Days As Double = CDbl(0)
