@@ -113,10 +113,10 @@ Public Class StockItem
         Me.Number = number
     End Sub
     Public Sub New(ByVal isMain As Boolean, ByVal id As Integer, ByVal idBranch As Integer, ByVal name As String, ByVal tooltip As String, ByVal eshopView As Boolean, ByVal fictiveStateShow As Boolean, ByVal fictiveState As Integer, ByVal distributive As Boolean, ByVal iconsOnly As Boolean, ByVal oldOrder As Integer)
-        Me.New(False, id, -1, "", name, String.Empty, eshopView, fictiveStateShow, fictiveState, False, False, 0)
+        Me.New(isMain, id, idBranch, "", name, tooltip, eshopView, fictiveStateShow, fictiveState, distributive, iconsOnly, oldOrder)
     End Sub
     Public Sub New(ByVal id As Integer, ByVal number As String, ByVal name As String, ByVal eshopView As Boolean, ByVal fictiveStateShow As Boolean, ByVal fictiveState As Integer, ByVal distributive As Boolean)
-        Me.New(False, id, -1, number, name, String.Empty, eshopView, fictiveStateShow, fictiveState, False, False, 0)
+        Me.New(False, id, -1, number, name, String.Empty, eshopView, fictiveStateShow, fictiveState, distributive, False, 0)
     End Sub
     ''' <summary>
     ''' Fills the rest with defaults: not main, branch -1, empty tooltip, not distributive, not
