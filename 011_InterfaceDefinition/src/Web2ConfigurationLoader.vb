@@ -183,9 +183,10 @@ Public Class Web2ConfigurationLoader
                 result.LoginPrefix = String.Empty
             End Try
             Try
-                ' Any nonzero leading number counts as True. "1" and "-1" give True; "0", "" and
-                ' text starting with a letter give False.
-                result.EshopDeliveryTimeAddVIN = Val(configNode.Attributes("EshopDeliveryTimeAddVIN").Value & String.Empty) <> 0
+                ' CBool accepts "True" or "False" and numeric text, where any nonzero number is
+                ' True. "1", "-1" and "True" give True; "0" and "False" give False, and "" or other
+                ' text falls to False in the Catch.
+                result.EshopDeliveryTimeAddVIN = CBool(configNode.Attributes("EshopDeliveryTimeAddVIN").Value & String.Empty)
             Catch ex As Exception
                 result.EshopDeliveryTimeAddVIN = False
             End Try
@@ -779,12 +780,12 @@ Public Class Web2ConfigurationLoader
 
             Try
                 ' This is the default catalogue language passed to the language settings, parsed
-                ' from the "TecDocLang" attribute text. Enum.Parse accepts either a member name or
+                ' from the "DefaultTecDocLang" attribute text. Enum.Parse accepts either a member name or
                 ' a number. An absent or unknown value keeps cs and does not affect the rest of
                 ' the block.
                 Dim EE_TD As Enums.TecDocLanguages = Enums.TecDocLanguages.cs
                 Try
-                    EE_TD = CType([Enum].Parse(GetType(Enums.TecDocLanguages), configNode.Attributes("TecDocLang").Value.ToString()), Enums.TecDocLanguages)
+                    EE_TD = CType([Enum].Parse(GetType(Enums.TecDocLanguages), configNode.Attributes("DefaultTecDocLang").Value.ToString()), Enums.TecDocLanguages)
                 Catch ex As Exception
                 End Try
 
@@ -2368,6 +2369,10 @@ Public Class Web2ConfigurationLoader
 
         tempAttribute = doc.CreateAttribute("CatalogTecDoc_AllowTecDocKBA")
         tempAttribute.Value = data.CatalogTecDoc_AllowTecDocKBA.ToString
+        configNode.Attributes.Append(tempAttribute)
+
+        tempAttribute = doc.CreateAttribute("CatalogTecDoc_UseAci_ShortcutReplacement")
+        tempAttribute.Value = data.CatalogTecDoc_UseAci_ShortcutReplacement
         configNode.Attributes.Append(tempAttribute)
 
         tempAttribute = doc.CreateAttribute("LaximoAvailability")
