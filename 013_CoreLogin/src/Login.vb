@@ -30,6 +30,7 @@ Public Class Login
             Stru.User = User
             Stru.Response = LoginResponseTypes.UserLogedIn
         End If
+        Dlg.Dispose()
 
         Return Stru
     End Function
