@@ -49,7 +49,11 @@ Public Class Exporter
                     ' Only this branch opens AdoSQLFiles, which GetCallRecordBytes needs. The 3CX
                     ' branch uses the shared Core connection instead.
                     AdoSQLFiles.Open("Provider=SQLOLEDB.1;Persist Security Info=False;User ID=sa;Initial Catalog=sn_data;Data Source=" & CallRecorderSQLStoreServerIPAdress.ToString & ";Use Procedure for Prepare=1;Auto Translate=True;Packet Size=4096;Workstation ID=WORKSTATION01;Use Encryption for Data=False;Tag with column collation when possible=False", CallRecorderSQLStoreUser.ToString, CallRecorderSQLStorePassword.ToString)
-                    ExportAudioFiles(folder)
+                    Try
+                        ExportAudioFiles(folder)
+                    Finally
+                        AdoSQLFiles.Close()
+                    End Try
             End Select
 
         End If
@@ -58,8 +62,8 @@ Public Class Exporter
 
     Public Function GetCallRecordBytes(ByVal FileName As String) As Byte()
         'možno využít pro odesílání přes email...
+        Dim rstemp As New ADODB.Recordset()
         Try
-            Dim rstemp As New ADODB.Recordset()
 
             ' Single quotes are doubled so the name stays inside the SQL literal. With Like, % and
             ' _ in a name act as wildcards, and only the first matching row is used.
@@ -75,6 +79,7 @@ Public Class Exporter
             rstemp = Nothing
 
         Catch
+            If rstemp IsNot Nothing AndAlso (rstemp.State And ObjectStateEnum.adStateOpen) <> 0 Then rstemp.Close()
             GetCallRecordBytes = Nothing
         End Try
     End Function

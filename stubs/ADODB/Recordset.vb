@@ -89,6 +89,12 @@ Public Class Recordset
         End Get
     End Property
 
+    Public ReadOnly Property State As ObjectStateEnum
+        Get
+            Return If(iFields Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+        End Get
+    End Property
+
     Public ReadOnly Property Fields As Fields
         Get
             CheckOpen()
