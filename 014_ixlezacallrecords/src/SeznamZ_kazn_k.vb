@@ -146,8 +146,9 @@ Public Class SeznamZákazník
         Next f
 
         ' ShowDialog blocks, so the list reloads only after the player is closed.
-        Dim p As New SoundPlayer(col)
-        p.ShowDialog()
+        Using p As New SoundPlayer(col)
+            p.ShowDialog()
+        End Using
         Me.Nacist(AX_Zakaznik1.IDKontakt)
 
     End Sub
@@ -277,7 +278,7 @@ Public Class SeznamZákazník
 
         Next f
 
-        Dim F2 As New FrmSendEmail
+        Using F2 As New FrmSendEmail
 
         If F2.ShowDialog = Windows.Forms.DialogResult.OK Then
 
@@ -286,6 +287,7 @@ Public Class SeznamZákazník
             p.SendbyEmail(F2.MailTo, F2.MailSubject, F2.MailText)
 
         End If
+        End Using
 
 
     End Sub
