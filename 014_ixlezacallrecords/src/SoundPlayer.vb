@@ -15,6 +15,7 @@ Public Class SoundPlayer
     Private AdoSQLFiles As New ADODB.Connection
     Private iFileName As String = ""
     Private iFileCollection As PhoneRecordInfoCollection
+    Private iExportedFiles As New System.Collections.Generic.List(Of String)
 
     'Pokud je fyzické PBX interface rùzné od nuly 
     Dim iPBXType As NETCore.Hardware.PBX.PBXInterfaceType = PBXInterfaceType.Default
@@ -205,6 +206,7 @@ Public Class SoundPlayer
             oSQLCommand.ExecuteNonQuery()
 
         Catch ex As Exception
+            Ixleza.Controls.UI.MsgboxTranslated("Chyba : " & ex.ToString)
         Finally
             NETCore.Database.Close(oSQLCommand)
         End Try
@@ -230,12 +232,14 @@ Public Class SoundPlayer
 
                 If bFSData IsNot Nothing Then
 
+                    sPath = ""
                     Try
                         sPath = oFile.ExportToDisc(bFSData, My.Application.Info.DirectoryPath, iFileCollection.Item(I).FileName.ToString)
                     Catch
                     End Try
 
                     If sPath <> "" Then
+                        iExportedFiles.Add(sPath)
                         AxWindowsMediaPlayer1.currentPlaylist.appendItem(AxWindowsMediaPlayer1.newMedia(sPath))
                     End If
 
@@ -317,6 +321,7 @@ Public Class SoundPlayer
                             If RecordStatus = 3 Then
                                 bFSData = GetCallRecordBytes3CX(iFileCollection.Item(I).IDZaznamu)
                                 If bFSData IsNot Nothing Then
+                                    sPath = ""
                                     Try
                                         ' GetFileName drops any directory from the stored name, so
                                         ' the file is written directly into the application
@@ -326,6 +331,7 @@ Public Class SoundPlayer
                                     End Try
 
                                     If sPath <> "" Then
+                                        iExportedFiles.Add(sPath)
                                         Dim oMedia As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(sPath)
                                         ' SetMediaInfo and SavePoznamka find the collection item
                                         ' through this RecordID attribute for both
@@ -351,12 +357,14 @@ Public Class SoundPlayer
 
                     If bFSData IsNot Nothing Then
 
+                        sPath = ""
                         Try
                             sPath = oFile.ExportToDisc(bFSData, My.Application.Info.DirectoryPath, System.IO.Path.GetFileName(iFileCollection.Item(I).FileName.ToString))
                         Catch
                         End Try
 
                         If sPath <> "" Then
+                            iExportedFiles.Add(sPath)
                             Dim oMedia As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(sPath)
                             oMedia.setItemInfo("RecordID", iFileCollection.Item(I).IDZaznamu)
                             AxWindowsMediaPlayer1.currentPlaylist.appendItem(oMedia)
@@ -454,12 +462,11 @@ noData:
         Try
             UI.TaskShow(Nothing, "Odstraňuji dočasné soubory.", "Odstraňují se  dočasné audio soubory.")
 
-            Dim I As Integer = 1
-            For I = 1 To iFileCollection.Count
+            For Each sFile As String In iExportedFiles
                 ' Delete errors are swallowed so a locked or missing file never blocks closing.
-                If System.IO.File.Exists(iFileCollection.Item(I).FileName) Then
+                If System.IO.File.Exists(sFile) Then
                     Try
-                        System.IO.File.Delete(iFileCollection.Item(I).FileName)
+                        System.IO.File.Delete(sFile)
                     Catch
                     End Try
                 End If
