@@ -10,6 +10,11 @@ Public Class Add_Ciselnik
     ''' </summary>
     Private iID As Integer = -1
 
+    ''' <summary>
+    ''' True only after the last save completed.
+    ''' </summary>
+    Private bUlozeno As Boolean = False
+
     Public Sub New(ByVal ID As Integer)
 
         ' This call is required by the designer.
@@ -31,6 +36,7 @@ Public Class Add_Ciselnik
     Private Sub Ulozit()
         Dim SQLcmd As New SqlClient.SqlCommand
         SQLcmd.Connection = Database.Connection
+        bUlozeno = False
 
         Try
             ' Active_Count is always written as 8, however many columns are ticked.
@@ -72,9 +78,10 @@ Public Class Add_Ciselnik
             SQLcmd.Parameters.AddWithValue("@Pole_7", IIf(Chk_7.Checked, TxtZnak_7.Text, ""))
             SQLcmd.Parameters.AddWithValue("@Pole_8", IIf(Chk_8.Checked, TxtZnak_8.Text, ""))
 
-            ' A failure goes to ErrorHandler and is not rethrown, so BtnOK_Click still returns OK
-            ' and closes the dialog.
+            ' A failure goes to ErrorHandler and is not rethrown; bUlozeno stays False, so
+            ' BtnOK_Click keeps the dialog open.
             SQLcmd.ExecuteNonQuery()
+            bUlozeno = True
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
@@ -261,6 +268,7 @@ Public Class Add_Ciselnik
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         Ulozit()
+        If Not bUlozeno Then Exit Sub
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
