@@ -7,6 +7,7 @@ Public Class Add_Polozka
     Private iIDCiselnik As Integer = -1
 
     Private AddNewMode As Boolean = False
+    Private bUlozeniSelhalo As Boolean = False
 
     ''' <summary>
     ''' Loads in the constructor, so captions, visibility and height are set before the form is
@@ -67,10 +68,9 @@ Public Class Add_Polozka
                 heightCount = heightCount + IIf(Trim(rst("Pole_7") & "").Length > 0, 1, 0)
                 heightCount = heightCount + IIf(Trim(rst("Pole_8") & "").Length > 0, 1, 0)
 
-                ' The height comes from the definition's Active_Count column, not from the
-                ' captions. Example: 3 active fields give 150 + 3 * 26 = 228. A NULL count becomes
-                ' 0 through Val, leaving 150.
-                Me.Height = 150 + Val(rst("Active_Count") & "") * pn_1.Height
+                ' The height comes from the number of non-blank captions counted above. Example: 3
+                ' visible fields give 150 + 3 * 26 = 228. No visible fields leave 150.
+                Me.Height = 150 + heightCount * pn_1.Height
             End If
             ' The reader must be closed before this same command and connection run the second
             ' query.
@@ -98,6 +98,7 @@ Public Class Add_Polozka
         End Try
     End Sub
     Public Sub Ulozit()
+        bUlozeniSelhalo = False
         Dim oCmd As New SqlClient.SqlCommand
         oCmd.Connection = database.Connection
         Try
@@ -127,8 +128,9 @@ Public Class Add_Polozka
 
             oCmd.ExecuteNonQuery()
         Catch ex As Exception
-            ' Errors are reported here and not rethrown, so the dialog still closes with OK even
-            ' if the update failed.
+            ' Errors are reported here and not rethrown; a failed update is recorded so the
+            ' dialog stays open.
+            bUlozeniSelhalo = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         Finally
             Core.NETCore.Database.Close(oCmd)
@@ -154,6 +156,7 @@ Public Class Add_Polozka
             Case Windows.Forms.DialogResult.OK
                 If (ValidateForm()) Then
                     Ulozit()
+                    If bUlozeniSelhalo Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
