@@ -20,7 +20,9 @@ Public Class Ciselnik
         ' The dialog returns its result through Tag, which starts out holding the list ID.
         myf.Tag = cCiselnikID
         myf.ShowDialog(owForm)
-        Return myf.Tag
+        Dim cRet As structure_CntrResponse = myf.Tag
+        myf.Dispose()
+        Return cRet
     End Function
     Function cn_Add_Polozka(ByVal cCiselnikID As Integer) As Integer
         ' The ID is reserved before the dialog opens, so it is already known to the add form; on
