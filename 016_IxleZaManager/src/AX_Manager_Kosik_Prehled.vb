@@ -227,7 +227,7 @@ Public Class AX_Manager_Kosik_Prehled
             Grd.DisplayLayout.Bands(0).Columns("Nazev_Polozky").Format = ""
             Grd.DisplayLayout.Bands(0).Columns("Sortiment").Format = ""
             Grd.DisplayLayout.Bands(0).Columns("Odberatel").Format = ""
-            Grd.DisplayLayout.Bands(0).Columns("Datum").Format = "dd.MM.yy hh:mm"
+            Grd.DisplayLayout.Bands(0).Columns("Datum").Format = "dd.MM.yy HH:mm"
             Grd.DisplayLayout.Bands(0).Columns("Uzivatel").Format = ""
             Grd.DisplayLayout.Bands(0).Columns("Stav").Format = ""
             ' "#0" shows quantities as whole numbers, so 12.4 is displayed as 12. The value in the
