@@ -575,8 +575,8 @@ Public Class BasketFinisher
                             ' sixth argument is the request when stock is positive, and otherwise
                             ' requested plus MJDispozice. The difference goes to the central
                             ' orders. Example: request 5 with MJDispozice -2 gives 3, so 5 - 3 = 2
-                            ' go to central supply. With MJDispozice exactly 0 the else branch
-                            ' runs and the difference is 0.
+                            ' go to central supply. With MJDispozice exactly 0 the first branch
+                            ' runs and nothing goes to central supply.
                             Dim iQuantity_Mnozstvi As Double = dblPocetVyobjednani + Warehouse.SkladoveKarty.Karta.MJZustatek(CInt(Val(srec("ID_Produkt") & "")), CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad).MJDispozice
                             Dim iIDProdukt As Integer = CInt(Val(srec("ID_Produkt") & ""))
                             Dim iIDSkladProdukt As Integer = Warehouse.SkladoveKarty.Karta.GetID(iIDProdukt, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, True)
@@ -587,7 +587,7 @@ Public Class BasketFinisher
                             Dim bPolozkaNeobjednavat As Boolean = IIf(Val(srec("Neobjednavat") & "") = 1, True, False)
                             Dim bPolozkaNeRezervovat As Boolean = IIf(Val(srec("Nerezervovat") & "") = 1, True, False)
                             If dblPocetVyobjednani > 0 Then
-                                If iQuantity_Mnozstvi > dblPocetVyobjednani Then
+                                If iQuantity_Mnozstvi >= dblPocetVyobjednani Then
                                     iIDObjPolozka = Odberatele.Objednavka.CreateItem(ID_Ord_SpediceOdb, iIDProdukt, dblPocetVyobjednani, 0, 0, dblPocetVyobjednani, dblCena_MJ_Pult_Cizi, dblCena_MJ_Cizi, dblPOLUcelkemslevas)
                                     If sPoznamka.Length > 0 Then Odberatele.Polozka.Poznamka(iIDObjPolozka) = sPoznamka
                                     Odberatele.Polozka.IDVozidlo(iIDObjPolozka) = CInt(Val(srec("ID_Vozidlo") & ""))
