@@ -12,8 +12,11 @@ Partial Public Class Frm_Akce
     Inherits IForm
 
 #Region "Ulozit"
+    Private bUlozitSelhalo As Boolean
+
     Public Sub Ulozit()
         Dim SQL As New SqlCommand
+        bUlozitSelhalo = False
         Try
             Dim VATrate As Double
             Dim DatumRezervace As String
@@ -91,8 +94,9 @@ Partial Public Class Frm_Akce
             SQL.Connection = Core.NETCore.Database.Connection
             SQL.ExecuteNonQuery()
         Catch ex As Exception
-            ' The error is reported but not rethrown. The caller in FormClosing therefore cannot
-            ' tell a failed save, and the dialog still closes with OK.
+            ' The error is reported but not rethrown. The flag lets the caller in FormClosing
+            ' tell a failed save and keep the dialog open.
+            bUlozitSelhalo = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             ' Close runs after both a successful and a failed update.
@@ -126,6 +130,10 @@ Partial Public Class Frm_Akce
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If bUlozitSelhalo Then
+                    Me.DialogResult = Windows.Forms.DialogResult.None
+                    e.Cancel = True
+                End If
             Else
                 Me.DialogResult = Windows.Forms.DialogResult.None
                 e.Cancel = True
@@ -143,7 +151,7 @@ Partial Public Class Frm_Akce
         If e.KeyCode = Keys.Up And optNB_NeniSklademb.Focused = False And optNB_VysokaCenab.Focused = False And _
             optOzveSe.Focused = False Then
             e.SuppressKeyPress = True
-            SendKeys.Send("^+{TAB}")
+            SendKeys.Send("+{TAB}")
 
         ElseIf e.KeyCode = Keys.Down And optNB_VysokaCenab.Focused = False And optOzveSe.Focused = False And _
             optZpracovat.Focused = False Then
