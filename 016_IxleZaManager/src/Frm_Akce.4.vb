@@ -221,7 +221,9 @@ Partial Public Class Frm_Akce
             nmeCenaCelkem_Pult.Value = nmeCenaMJ_Pult.Value * nmPozadavek.Value
             ' Derives the extra discount from a typed net price. For example, base 200, net 170
             ' and base discount 10 give (100/200) * 30 - 10 = 5.
-            nm_SlevaProcenta_Dalsi.Value = ((100 / nmeCenaMJ_Pult.Value) * (nmeCenaMJ_Pult.Value - nmeCenaPoSleve_ZaMJ.Value)) - nmeSlevaProc.Value
+            If nmeCenaMJ_Pult.Value <> 0 Then
+                nm_SlevaProcenta_Dalsi.Value = ((100 / nmeCenaMJ_Pult.Value) * (nmeCenaMJ_Pult.Value - nmeCenaPoSleve_ZaMJ.Value)) - nmeSlevaProc.Value
+            End If
             nmeCenaPoSleve_Celkem.Value = nmeCenaPoSleve_ZaMJ.Value * nmPozadavek.Value
             nmeSlevaCastka.Value = nmeCenaCelkem_Pult.Value - nmeCenaPoSleve_Celkem.Value
         Catch ex As Exception
@@ -358,8 +360,9 @@ Partial Public Class Frm_Akce
 
     Private Sub btnPriceHistory_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPriceHistory.Click
         ' History opens with the current unit price after discount for comparison.
-        Dim fm As New frmItemPriceHistory(iIDProdukt, iIDPartner, nmeCenaPoSleve_ZaMJ.Value)
-        fm.ShowDialog(Me)
+        Using fm As New frmItemPriceHistory(iIDProdukt, iIDPartner, nmeCenaPoSleve_ZaMJ.Value)
+            fm.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub OptRezervace_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OptRezervace.CheckedChanged
