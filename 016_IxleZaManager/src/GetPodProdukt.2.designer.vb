@@ -1190,7 +1190,7 @@ Partial Class GetPodProdukt
         ButtonTool29.SharedPropsInternal.Caption = "Rychlé naskladnění (inventární příjem)"
         ButtonTool29.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlShiftA
         ButtonTool30.SharedPropsInternal.Caption = "Rychlé vyskladnění (inventární výdej)"
-        ButtonTool30.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlShiftR
+        ButtonTool30.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.None
         Appearance9.Image = Global.IxleZa.Manager.My.Resources.Resources.printer_16
         ButtonTool31.SharedPropsInternal.AppearancesSmall.Appearance = Appearance9
         ButtonTool31.SharedPropsInternal.Caption = "Tisk štítku na zboží"
