@@ -262,7 +262,7 @@ Partial Public Class GetPodProdukt
                 Umisteni1.Nacist(-1)
             End If
         Catch ex As Exception
-
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
