@@ -342,7 +342,7 @@ Partial Public Class GetPodProdukt : Inherits Ixleza.Controls.IForm
 
             ' The cell value is an Object compared with an Integer, so the comparison relies on
             ' late-bound conversion. A null cell does not match.
-            If iIDLevel = 2 AndAlso e.Row.Cells("IDPodprodukt").Value = iIDLevel2Product Then
+            If iIDLevel = 2 AndAlso Not IsDBNull(e.Row.Cells("IDPodprodukt").Value) AndAlso e.Row.Cells("IDPodprodukt").Value = iIDLevel2Product Then
                 ' Replaces any archived appearance set on this cell above.
                 e.Row.Cells("Kod_Zbozi").Appearance = Grd.DisplayLayout.Appearances("apSelectedProduct")
             End If
