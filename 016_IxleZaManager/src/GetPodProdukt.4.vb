@@ -113,6 +113,11 @@ Partial Public Class GetPodProdukt
 
 
     Select Case e.Tool.Key
+      Case "FastInventaryAdd", "FastInventaryRemove", "ZadatPult", "ZadatNakup", "PriceInfo"
+        If Grd.Selected.Rows.Count = 0 Then Return
+    End Select
+
+    Select Case e.Tool.Key
       Case "mn"
       Case "ZmenaNazvu"
         ' The grid is reloaded only when the rename returns a positive ID.
@@ -281,11 +286,12 @@ Partial Public Class GetPodProdukt
         UltraToolbarsManager1.Tools("mn_SKP").SharedProps.Enabled = False
         UltraToolbarsManager1.Tools("mn_PP").SharedProps.Enabled = False
         UltraToolbarsManager1.Tools("AddMinicross").SharedProps.Enabled = False
+        UltraToolbarsManager1.Tools("PrintStockLabel").SharedProps.Enabled = False
       End If
 
       ' With no selected row, Rows(0) throws here and the Catch swallows it. mn_SKP and mn_PP then
-      ' stay disabled from the block above, and PrintStockLabel keeps whatever state it had
-      ' before.
+      ' stay disabled from the block above, and PrintStockLabel also stays disabled from that
+      ' block.
       If Val(Grd.Selected.Rows(0).Cells("IDSkladKarta").Value & "") < 1 Then
         UltraToolbarsManager1.Tools("mn_SKP").SharedProps.Enabled = False
       Else
