@@ -61,7 +61,8 @@ Partial Public Class GetPodProdukt
 
             Price = CPID.CenaNakupni
 
-            Price = Database.cSysnum(Row.Cells("CenaPrumer").Value & "")
+            If Row.Cells("CenaPrumer").Tag Is Nothing Then Row.Cells("CenaPrumer").Tag = Row.Cells("CenaPrumer").Value & ""
+            Price = Database.cSysnum(Row.Cells("CenaPrumer").Tag & "")
             ' ExRateDivide chooses the conversion direction: when it is False the price is divided
             ' by ExRate, otherwise multiplied. For example, 200 with ExRate 25 gives 8 when
             ' dividing and 5000 when multiplying.
@@ -171,6 +172,7 @@ Partial Public Class GetPodProdukt
     Private Sub btnDetailVypoctu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetailVypoctu.Click
         ' This uses the first selected grid row, so a row must be selected before the button is
         ' pressed.
+        If Me.Grd.Selected.Rows.Count = 0 Then Exit Sub
         Dim frm As New Core.frmPriceInfo(Me.Grd.Selected.Rows(0).Cells("IDPodprodukt").Value, iIDKontakt, iIDPrijemce)
         frm.ShowDialog()
     End Sub
