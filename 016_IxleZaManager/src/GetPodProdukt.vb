@@ -149,13 +149,13 @@ Partial Public Class GetPodProdukt
         End If
 
         ' These two checks overwrite the ones above and read the rounded label text, not the raw
-        ' amounts. An amount of 0.04 shows as "0.0", Val gives 0 and the button stays disabled.
-        If Val(Me.lblRezervace.Text) > 0 Then
+        ' amounts. An amount of 0.04 shows as "0.0", CDbl gives 0 and the button stays disabled.
+        If CDbl(Me.lblRezervace.Text) > 0 Then
             Me.btnRezervace.Enabled = True
         Else
             Me.btnRezervace.Enabled = False
         End If
-        If Val(Me.lblObjednanouDodavatele.Text) > 0 Then
+        If CDbl(Me.lblObjednanouDodavatele.Text) > 0 Then
             Me.btnObjednavky.Enabled = True
         Else
             Me.btnObjednavky.Enabled = False
