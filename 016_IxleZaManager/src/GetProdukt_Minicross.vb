@@ -6,7 +6,7 @@ Public Class GetProdukt_Minicross
    Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
       ' Appending "" turns a DBNull into "", so Val gives 0 and the dialog stays open for a row
       ' with no linked group.
-      If Val(Grd.Selected.Rows(0).Cells("ID_Skupina").Value & "") = 0 Then
+      If Grd.Selected.Rows.Count > 0 AndAlso Val(Grd.Selected.Rows(0).Cells("ID_Skupina").Value & "") = 0 Then
          Exit Sub
       End If
       Me.DialogResult = Windows.Forms.DialogResult.OK
