@@ -564,6 +564,8 @@ Public Class Get_Podprodukt_Cross
     ''' </summary>
     Private Sub Grd_ClickCellButton(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles Grd.ClickCellButton
 
+        If IsDBNull(e.Cell.Row.Cells("IDPodprodukt").Value) Then Exit Sub
+
         If TestItemExist(Val(e.Cell.Row.Cells("IDPodprodukt").Value)) = False Then
 
             'Podprodukt
@@ -596,7 +598,7 @@ Public Class Get_Podprodukt_Cross
                 ' Promotion price as a percentage off the list price. For example, list price 200
                 ' and promotion price 150 give 100 / 200 * 50 = 25. The other three discounts are
                 ' zeroed so the whole reduction sits in RabatSpecialni.
-                cCena.RabatSpecialni = 100 / cCena.CenaPultova * (cCena.CenaPultova - cCena.CenaProdejni)
+                cCena.RabatSpecialni = If(cCena.CenaPultova = 0, 0, 100 / cCena.CenaPultova * (cCena.CenaPultova - cCena.CenaProdejni))
                 AkcniCena = True
 
             Else
@@ -703,7 +705,7 @@ Public Class Get_Podprodukt_Cross
                         Cena.RabatMnozstevni = 0
                         ' Same rule as in Grd_ClickCellButton: list price 200 and promotion price
                         ' 150 give 25 in RabatSpecialni, with the other discounts at zero.
-                        Cena.RabatSpecialni = 100 / Cena.CenaPultova * (Cena.CenaPultova - Cena.CenaProdejni)
+                        Cena.RabatSpecialni = If(Cena.CenaPultova = 0, 0, 100 / Cena.CenaPultova * (Cena.CenaPultova - Cena.CenaProdejni))
                         AkcniCena = True
 
                     Else
@@ -868,6 +870,7 @@ Public Class Get_Podprodukt_Cross
                 ' Only the first selected entry is removed. The tool is enabled only while at
                 ' least one entry is selected.
                 LstItems.SelectedItems(0).Remove()
+                Set_Tlacitka()
 
         End Select
 
