@@ -123,7 +123,7 @@ Public Class Manager_MJDodavatele
             For Each row As DataRow In ds.Tables(0).Rows
                 ' Only rows of this supplier are filtered by the config; every other supplier
                 ' keeps all its branches.
-                If row("Dodavatel_Zkratka") = "GALLENEX" Then
+                If row("Dodavatel_Zkratka").ToString = "GALLENEX" Then
                     'Porovnej s konfigurací...
                     Dim match As Boolean = False
                     For Each config As frmListProducts.dataArr In arrConfig
