@@ -163,7 +163,7 @@ Partial Public Class Manager_MJVeSkladech
                 Dim MJSkladem As Double = Database.cSysnum(Me.Grd.SelectedValue("Skladem"))
                 ' Only a positive product ID from the picker continues.
                 If IDProdukt > 0 Then
-                    Dim frm As New frmObjednatZeSkladu(IDProdukt, Me.Grd.SelectedID)
+                    Using frm As New frmObjednatZeSkladu(IDProdukt, Me.Grd.SelectedID)
                     If frm.ShowDialog() = DialogResult.OK Then
                         iMnozstvi = frm.nmPozadavek.Value
                         ' The first card belongs to the requesting warehouse and the second to the
@@ -211,6 +211,7 @@ Partial Public Class Manager_MJVeSkladech
                         Me.Nacist()
                         Ixleza.Controls.UI.MsgboxTranslated("Hotovo", MsgBoxStyle.Information, Nothing, "")
                     End If
+                    End Using
 
                 End If
         End Select
