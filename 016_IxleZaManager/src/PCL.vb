@@ -45,6 +45,7 @@ Public Class PCL
         Dim frmHistory As New frmItemPriceHistory(IDSkupina, IDPartner, CurrentPrice)
         ' This blocks until the history window closes.
         frmHistory.ShowDialog()
+        frmHistory.Dispose()
     End Sub
 
 End Class
