@@ -8,8 +8,8 @@ Partial Public Class Translator
 #Region "Declaration"
 
     Public Shared Sub TranslateContainer(ByVal container As Control)
-        Try
             For Each item As Control In container.Controls
+                Try
                 'Plne vicerezimove labely, a tlacitka
                 If TypeOf item Is ILabel Then
                     ' Trimming is set before the caption changes, so translated text wider
@@ -30,9 +30,9 @@ Partial Public Class Translator
                     If TypeOf item Is UserControl Then Continue For
                     TranslateContainer(item)
                 End If
+                Catch ex As Exception
+                End Try
             Next
-        Catch ex As Exception
-        End Try
     End Sub
 
     Public Shared Sub TranslateContainer(ByVal toolbar As IxleZa.Controls.IToolbar)
