@@ -65,7 +65,7 @@ Public Class ctlKosik
             "           SKLAD_Kosik.OzveSe, " & _
             "            SKLAD_Kosik.Zauctovat, " & _
             "            SKLAD_Kosik.Objednat, " & _
-            "            a_Ciselnik_3.Val_3 AS Skladem_Jednotka, " & _
+            "            a_Ciselnik_4.Val_3 AS Skladem_Jednotka, " & _
             "            a_Ciselnik_1.Val_3 AS Pozadavek_Jednotka, " & _
             "            a_Ciselnik_2.Val_3 AS Rezervace_Jednotka, " & _
             "            a_Ciselnik_3.Val_3 AS Objednavka_Jednotka, " & _
