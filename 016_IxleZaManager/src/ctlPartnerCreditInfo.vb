@@ -14,7 +14,7 @@ Public Class ctlPartnerCreditInfo
         bg.WorkerSupportsCancellation = True
         bg.WorkerReportsProgress = True
         iIDPartner = IDPartner
-        ' This is read on the UI thread before the worker starts; bg_DoWork reads this field to
+        ' This is read on the UI thread before the worker starts and is passed to bg_DoWork to
         ' decide on conversion.
         iIDPartnerCurrency = Core.NETCore.Partneri.Partner.IDCurrency(IDPartner)
 
@@ -42,10 +42,15 @@ Public Class ctlPartnerCreditInfo
         If IDPartner < 1 Then
             Exit Sub
         End If
-        If bg.IsBusy Then bg.CancelAsync()
+        If bg.IsBusy Then
+            bg.CancelAsync()
+            bg = New System.ComponentModel.BackgroundWorker
+            bg.WorkerSupportsCancellation = True
+            bg.WorkerReportsProgress = True
+        End If
         Application.DoEvents()
         ShowIndicator()
-        bg.RunWorkerAsync(IDPartner)
+        bg.RunWorkerAsync(New Integer() {IDPartner, iIDPartnerCurrency})
     End Sub
 
 #Region "BackgroundWorker"
@@ -53,7 +58,9 @@ Public Class ctlPartnerCreditInfo
         Try
             ' This shadows the field of the same name; the ID comes from the RunWorkerAsync
             ' argument.
-            Dim iIDPartner As Integer = Val(e.Argument)
+            Dim args As Integer() = DirectCast(e.Argument, Integer())
+            Dim iIDPartner As Integer = args(0)
+            Dim iIDPartnerCurrency As Integer = args(1)
             Dim CreditInfo As InterfaceDefinition.RALMETECInformation.PartnerCreditInfo = Core.NETCore.Partneri.Kredit.StavKreditu(iIDPartner, True)
             Dim er As ExchangeRates.ExchnageRate
 
