@@ -5,7 +5,7 @@ Imports Core.Shared.WorldRegions
 Partial Public Class ctlPartnerSellInfo
     Inherits UserControl
 
-    Private WithEvents bg As New System.ComponentModel.BackgroundWorker
+    Private WithEvents bg As New System.ComponentModel.BackgroundWorker With {.WorkerSupportsCancellation = True}
 
     ''' <summary>
     ''' This stays -1 until InitControl is called.
@@ -57,6 +57,10 @@ Partial Public Class ctlPartnerSellInfo
         ' CancelAsync only requests cancellation and does not wait for the worker to stop.
         If Me.bg.IsBusy Then
             Me.bg.CancelAsync()
+            Do While Me.bg.IsBusy
+                Application.DoEvents()
+                System.Threading.Thread.Sleep(10)
+            Loop
         End If
 
         ' This lets the cleared panel paint before the load starts.
@@ -111,6 +115,7 @@ Partial Public Class ctlPartnerSellInfo
 
         ' The result is passed to the RunWorkerCompleted handler.
         e.Result = oData
+        If Me.bg.CancellationPending Then e.Cancel = True
     End Sub
 
     Private Sub bg_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bg.RunWorkerCompleted
