@@ -8,9 +8,23 @@ Public Class ctlPosition
     Dim iIDDodavatel As Integer = -1
     Dim iIDSklad As Integer = -1
 
+    Dim iNoveIDSkupina As Integer = -1
+    Dim iNoveIDDodavatel As Integer = -1
+    Dim iNoveIDSklad As Integer = -1
+    Dim bNoveNacteni As Boolean = False
+
     Private WithEvents BG As New System.ComponentModel.BackgroundWorker
 
     Public Sub Nacist(ByVal IDSkupina As Integer, ByVal IDDodavatel As Integer, ByVal IDSklad As Integer)
+        If BG.IsBusy Then
+            iNoveIDSkupina = IDSkupina
+            iNoveIDDodavatel = IDDodavatel
+            iNoveIDSklad = IDSklad
+            bNoveNacteni = True
+            lblPozice.Text = "Načítání..."
+            Exit Sub
+        End If
+
         iIDSkupina = IDSkupina
         iIDDodavatel = IDDodavatel
         iIDSklad = IDSklad
@@ -88,6 +102,17 @@ Public Class ctlPosition
     End Sub
 
     Private Sub BG_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BG.RunWorkerCompleted
+        If bNoveNacteni Then
+            bNoveNacteni = False
+            Nacist(iNoveIDSkupina, iNoveIDDodavatel, iNoveIDSklad)
+            Exit Sub
+        End If
+
+        If e.Error IsNot Nothing Then
+            lblPozice.Text = "Chyba při načtení"
+            Exit Sub
+        End If
+
         ' Appending "" turns a Nothing result into an empty string before trimming.
         lblPozice.Text = Trim(e.Result & "")
     End Sub
