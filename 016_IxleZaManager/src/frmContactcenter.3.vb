@@ -21,12 +21,12 @@ Partial Public Class frmContactCenter
    Public Sub HledatFulltext()
       Try
 
+         txtHledat.Text = Trim(txtHledat.Text)
+
          If txtHledat.Text.Length < 2 Then
             UI.MsgboxTranslated("Hledaný text musí mít alespoň 2 písmena.", MsgBoxStyle.OkOnly, Nothing, "")
             Return
          End If
-
-         txtHledat.Text = Trim(txtHledat.Text)
          Dim CountGroups As Integer
          ' A positive result is passed on to DoplnZbozi as the product group id. -2 means nothing
          ' was found. Any other value, such as 0 or -1, ends the search silently.
