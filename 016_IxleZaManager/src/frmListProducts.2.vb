@@ -63,9 +63,10 @@ Partial Public Class frmListProducts
 
         'load default partner area
         If IDKontakt > 1 Then
-            ' With IDKontakt of 1 or less, iIDArea is not touched. It stays -1 on the first call,
-            ' or keeps the previous partner's area when the dialog is reused.
+            ' With IDKontakt of 1 or less, iIDArea is reset to -1, also when the dialog is reused.
             iIDArea = NETCore.Partneri.Partner.CenovaOblast(IDKontakt)
+        Else
+            iIDArea = -1
         End If
 
         ' A sub-product is shown as its parent. iIDProdukt takes the parent ID, and
