@@ -167,7 +167,7 @@ Partial Public Class frmListProducts
                                    "					CASE WHEN datepart(WEEKDAY,  getdate()) = 1 THEN Valid_PO WHEN datepart(WEEKDAY,  getdate()) = 2 THEN Valid_UT  WHEN datepart(WEEKDAY,  getdate()) = 3 THEN Valid_ST WHEN datepart(WEEKDAY,  getdate()) = 4 THEN Valid_CT WHEN datepart(WEEKDAY,  getdate()) = 5 THEN Valid_PA WHEN datepart(WEEKDAY,  getdate()) = 6 THEN Valid_SO WHEN datepart(WEEKDAY,  getdate()) = 7 THEN Valid_NE END as ValidDay " & _
                                    "					FROM	DELIVERY_Times with (nolock) " & _
                                    "					WHERE IDStredisko=" & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko & " " & _
-                                   "					) DeliveryTimes group by IDDodavatel ,IDStredisko ) DeliveryTimes " & _
+                                   "					) DeliveryTimes WHERE isnull(DeliveryTimes.ValidDay,0)=1 group by IDDodavatel ,IDStredisko ) DeliveryTimes " & _
                                    "					ON	DeliveryTimes.IDDodavatel=Produkty.ID_Dodavatel  " & _
                                    "		" & _
                                    "ORDER BY   v_PRODUKTY_Priorita.Priorita Desc "
@@ -249,6 +249,7 @@ Partial Public Class frmListProducts
     ''' </summary>
     Private Sub ShowOnlineStates()
         Dim listId As List(Of Integer)
+        Dim newStockConfig As Boolean = True
 
         For Each r As Infragistics.Win.UltraWinGrid.UltraGridRow In Grd.Rows
             If Val(r.Cells("OnlineSupplierWS").Value & "") = 1 Then
@@ -269,7 +270,10 @@ Partial Public Class frmListProducts
                         arr.StockID.Add(id)
                     Next
 
-                    arrStockConfig = New Generic.List(Of dataArr)
+                    If newStockConfig Then
+                        arrStockConfig = New Generic.List(Of dataArr)
+                        newStockConfig = False
+                    End If
                     arrStockConfig.Add(arr)
                 End If
             End If
