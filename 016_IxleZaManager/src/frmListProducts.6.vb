@@ -24,7 +24,7 @@ Partial Public Class frmListProducts
 
             Case "FastInventaryAdd"
                 If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(7802) Then Exit Sub
-                If Core.NETCore.Warehouse.Prijemka.GetNew.FastInventaryAdd(Val(Grd.Selected.Rows.Item(0).Cells.Item("IDPodprodukt").Value & "")) Then Nacist()
+                If Grd.Selected.Rows.Count > 0 AndAlso Core.NETCore.Warehouse.Prijemka.GetNew.FastInventaryAdd(Val(Grd.Selected.Rows.Item(0).Cells.Item("IDPodprodukt").Value & "")) Then Nacist()
             Case "FastInventaryRemove"
                 If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(7802) Then Exit Sub
                 If Core.NETCore.Warehouse.Vydejka.GetNew.FastInventaryRemove(Val(Grd.Selected.Rows.Item(0).Cells.Item("IDPodprodukt").Value & "")) Then Nacist()
@@ -185,7 +185,7 @@ Partial Public Class frmListProducts
         Try
             Core.Printing.UI.PrintDialog(203, IDSkladkarta, "Štítek na zboží", Me, -1)
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod, Core.Login.Enums.InterfaceTypes.ClientApp)
         End Try
     End Sub
 
@@ -209,18 +209,18 @@ Partial Public Class frmListProducts
                 UltraToolbarsManager1.Tools.Item("AddMinicross").SharedProps.Enabled = False
             End If
 
-            If Val(Grd.Selected.Rows.Item(0).Cells.Item("IDSkladKarta").Value & "") < 1 Then
+            If Grd.Selected.Rows.Count = 0 OrElse Val(Grd.Selected.Rows.Item(0).Cells.Item("IDSkladKarta").Value & "") < 1 Then
                 UltraToolbarsManager1.Tools.Item("mn_SKP").SharedProps.Enabled = False
             Else
                 UltraToolbarsManager1.Tools.Item("mn_SKP").SharedProps.Enabled = True
             End If
 
-            If Val(Grd.Selected.Rows.Item(0).Cells.Item("IDPodprodukt").Value & "") < 1 Then
+            If Grd.Selected.Rows.Count = 0 OrElse Val(Grd.Selected.Rows.Item(0).Cells.Item("IDPodprodukt").Value & "") < 1 Then
                 UltraToolbarsManager1.Tools.Item("mn_PP").SharedProps.Enabled = False
             Else
                 UltraToolbarsManager1.Tools.Item("mn_PP").SharedProps.Enabled = True
             End If
-            If Grd.Selected.Rows.Count = 1 And Val(Grd.Selected.Rows.Item(0).Cells.Item("IDSkladKarta").Value & "") > 0 Then
+            If Grd.Selected.Rows.Count = 1 AndAlso Val(Grd.Selected.Rows.Item(0).Cells.Item("IDSkladKarta").Value & "") > 0 Then
                 UltraToolbarsManager1.Tools.Item("PrintStockLabel").SharedProps.Enabled = True
             Else
                 UltraToolbarsManager1.Tools.Item("PrintStockLabel").SharedProps.Enabled = False
@@ -465,6 +465,7 @@ Partial Public Class frmListProducts
     End Sub
 
     Private Sub btnVypocetCeny_Click(sender As Object, e As EventArgs) Handles btnVypocetCeny.Click
+        If Grd.Selected.Rows.Count = 0 Then Exit Sub
         Dim frm As New Core.frmPriceInfo(Grd.Selected.Rows.Item(0).Cells.Item("IDPodprodukt").Value, iIDKontakt, iIDPrijemce)
         frm.ShowDialog()
 
