@@ -1800,7 +1800,7 @@ Partial Class frmListProducts
         ButtonTool30.SharedPropsInternal.Caption = "Rychlé naskladnění (inventární příjem)"
         ButtonTool30.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlShiftA
         ButtonTool31.SharedPropsInternal.Caption = "Rychlé vyskladnění (inventární výdej)"
-        ButtonTool31.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlShiftR
+        ButtonTool31.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.None
         Appearance77.Image = My.Resources.printer_16
         ButtonTool32.SharedPropsInternal.AppearancesSmall.Appearance = Appearance77
         ButtonTool32.SharedPropsInternal.Caption = "Tisk štítku na zboží"
