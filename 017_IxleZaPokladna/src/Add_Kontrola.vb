@@ -117,6 +117,7 @@ Public Class Add_Kontrola
     Private Sub BtnStorno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStorno.Click
         If AddNewMode = True Then
             DeleteRecord("DOKLADY_PrijmoveDoklady", CInt(Val(iID)), False, "")
+            AddNewMode = False
         End If
         Me.DialogResult = DialogResult.Cancel
         Me.Close()
@@ -147,6 +148,7 @@ Public Class Add_Kontrola
         If f.ShowDialog = DialogResult.OK Then
             NacistPodpis()
         End If
+        f.Dispose()
     End Sub
 
     Private Sub txtStav_Fyzicky_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtStav_Fyzicky.ValueChanged
