@@ -28,6 +28,7 @@ Public Class Add_PocatecniStav
             Dim local_reader As SqlClient.SqlDataReader
 
             local_reader = local_cmd.ExecuteReader
+            Try
 
             ' If no receipt has this ID, the labels keep "---" and the amount stays empty.
             If local_reader.Read Then
@@ -41,7 +42,9 @@ Public Class Add_PocatecniStav
                 lblMena.Text = Core.NETCore.WorldRegions.Currency.Currency(Val(local_reader("ID_Mena") & "")).Zkratka
             End If
 
-            Core.NETCore.Database.Close(local_reader, local_cmd)
+            Finally
+                Core.NETCore.Database.Close(local_reader, local_cmd)
+            End Try
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
