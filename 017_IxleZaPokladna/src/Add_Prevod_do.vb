@@ -13,6 +13,7 @@ Public Class Add_Prevod_do
     Inherits Ixleza.Controls.IForm
     Private iID As Integer = -1
     Private AddNewMode As Boolean = False
+    Private bUlozeno As Boolean = False
 
     Public Sub New(ByVal ID As Integer, ByVal AddNewMode As Boolean)
         InitializeComponent()
@@ -44,8 +45,8 @@ Public Class Add_Prevod_do
                 'kontrola uprav - pokud neni admin, tak ma pravo editovat jen rozpracovaný pohyb uživatele přihlášeného do systému
                 If (Val(rdrSS("ID_Uzivatel") & "") <> Core.CurrentConnection.mdCurrent.User.ID) And Not Core.CurrentConnection.mdCurrent.User.IsSupervisor Then
                     BtnOK.Enabled = False
-                    CtlUzivatel1.isReadOnly = False
-                    nm_Castka.ReadOnly = False
+                    CtlUzivatel1.isReadOnly = True
+                    nm_Castka.ReadOnly = True
                     TxtUcel.ReadOnly = True
                 End If
 
@@ -83,6 +84,7 @@ Public Class Add_Prevod_do
         Core.NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.WaitCursor)
         System.Windows.Forms.Application.DoEvents()
 
+        bUlozeno = False
         Try
             Select Case AddNewMode
                 Case False
@@ -132,6 +134,7 @@ Public Class Add_Prevod_do
                     ' longer deletes it.
                     AddNewMode = False
             End Select
+            bUlozeno = True
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
@@ -161,6 +164,7 @@ Public Class Add_Prevod_do
                     e.Cancel = True
                 Else
                     Ulozit()
+                    If Not bUlozeno Then e.Cancel = True
                 End If
             Case Windows.Forms.DialogResult.Cancel
                 If AddNewMode Then
@@ -226,7 +230,7 @@ Public Class Add_Prevod_do
         If AddNewMode Then
             BtnPodpis.Enabled = False
         Else
-            Dim cmdSS As SqlClient.SqlCommand = New SqlClient.SqlCommand("SELECT Podepsano,Podepsano_Datum,ID_Uzivatel_2 from DOKLADY_PrijmoveDoklady WHERE ID=" & iID, Core.NETCore.Database.Connection)
+            Dim cmdSS As SqlClient.SqlCommand = New SqlClient.SqlCommand("SELECT Podepsano,Podepsano_Datum,ID_Uzivatel_2,ID_Uzivatel from DOKLADY_PrijmoveDoklady WHERE ID=" & iID, Core.NETCore.Database.Connection)
             Dim rdrSS As SqlClient.SqlDataReader = cmdSS.ExecuteReader()
             If rdrSS.Read Then 'pokud polozka najita
                 ' A signed transfer becomes fully read-only, and saving is disabled.
@@ -240,12 +244,13 @@ Public Class Add_Prevod_do
                 Else
                     LblDatumPodpis.Text = "<---<není>--->"
                     LblUzivatelPodpis.Text = "<---<není>--->"
-                    BtnOK.Enabled = True
-                    CtlUzivatel1.isReadOnly = False
+                    Dim bPravo As Boolean = (Val(rdrSS("ID_Uzivatel") & "") = Core.CurrentConnection.mdCurrent.User.ID) Or Core.CurrentConnection.mdCurrent.User.IsSupervisor
+                    BtnOK.Enabled = bPravo
+                    CtlUzivatel1.isReadOnly = True
                     If Not AddNewMode Then
                         nm_Castka.ReadOnly = True
                     End If
-                    TxtUcel.ReadOnly = False
+                    TxtUcel.ReadOnly = Not bPravo
                 End If
             End If
             Core.NETCore.Database.Close(rdrSS, cmdSS)
