@@ -26,8 +26,8 @@ Partial Public Class Add_PrijmovyDoklad
         Nacist()
 
         ' Runs after Nacist because DT_Zavedeni only holds the receipt's date once the record is
-        ' read. The fiscal check below then sets the info label and control state again, so its
-        ' result is what the form shows.
+        ' read. The fiscal check below may set the info label and control state again, but it
+        ' leaves a receipt in a locked period disabled.
         If Core.Periody.Overovani.Uzamceno(Me.DT_Zavedeni.Value) Then
             Me.InfoLabel1.SetInfoText("Pokladní doklad se nachází v uzamčené účetní periodě a nelze ho již měnit.", Me.Height)
             Me.DisableCtrl()
@@ -43,7 +43,7 @@ Partial Public Class Add_PrijmovyDoklad
             Me.InfoLabel1.UnlockButton = True
             Me.InfoLabel1.SetInfoText("Doklad je tisknut přes fiskální modul. Nelze provádět změny", Me.Height)
             Me.DisableCtrl()
-        Else
+        ElseIf Not Core.Periody.Overovani.Uzamceno(Me.DT_Zavedeni.Value) Then
             Me.InfoLabel1.ResetInfoText()
             Me.EnableCtrl()
         End If
@@ -103,9 +103,10 @@ Partial Public Class Add_PrijmovyDoklad
     ''' is found the fields keep their designer defaults, but attachments are still loaded.
     ''' </summary>
     Private Sub Nacist()
+        Dim SelectMyData As SqlClient.SqlCommand = Nothing
+        Dim MyData As SqlClient.SqlDataReader = Nothing
         Try
-            Dim SelectMyData As New SqlClient.SqlCommand("SELECT * from DOKLADY_PrijmoveDoklady where ID=" & iID, Core.NETCore.Database.Connection)
-            Dim MyData As SqlClient.SqlDataReader
+            SelectMyData = New SqlClient.SqlCommand("SELECT * from DOKLADY_PrijmoveDoklady where ID=" & iID, Core.NETCore.Database.Connection)
             MyData = SelectMyData.ExecuteReader
 
             If MyData.Read Then
@@ -176,6 +177,7 @@ Partial Public Class Add_PrijmovyDoklad
             ' Any load error, including a failed lookup, ends loading at that point and is only
             ' shown in a message box.
             Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            If MyData IsNot Nothing AndAlso Not MyData.IsClosed Then Core.NETCore.Database.Close(MyData, SelectMyData)
         End Try
     End Sub
 
@@ -340,6 +342,8 @@ Partial Public Class Add_PrijmovyDoklad
 
     Private Sub BtnOKNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnOKNew.Click
 
+        If Not Me.ValidateForm() Then Exit Sub
+
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
 
@@ -352,12 +356,13 @@ Partial Public Class Add_PrijmovyDoklad
 
         ' Saves the current values, then moves the form to a new ID in add mode. The next save
         ' writes the same values to the new record.
+        If Not Me.ValidateForm() Then Exit Sub
         Me.Ulozit()
 
         AddNewMode = True
         iID = Core.NETCore.Database.NewID("DOKLADY_PrijmoveDoklady")
 
-        Me.LblCislo.Text = Series.GetTemporarySeries(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.DocumentSeries.Enums.DocumentType.IncomeSaleInvoice)
+        Me.LblCislo.Text = Series.GetTemporarySeries(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.DocumentSeries.Enums.DocumentType.IncomeSaleDoc)
     End Sub
 
     Private Sub btnTisk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTisk.Click
@@ -427,7 +432,7 @@ Partial Public Class Add_PrijmovyDoklad
 
         If Divide = False Then
             nmCastkaZakladni.Value = nm_Castka.Value * nmKurz.Value
-        Else
+        ElseIf nmKurz.Value <> 0 Then
             nmCastkaZakladni.Value = nm_Castka.Value / nmKurz.Value
         End If
     End Sub
