@@ -41,8 +41,8 @@ Public Class Add_VydajovyDoklad
         End If
 
 
-        ' This check runs after the closed-period check, so its branch decides the final enabled
-        ' state and the info text.
+        ' This check runs after the closed-period check; a voucher in a closed period stays
+        ' locked whichever way it was printed.
         If NETCore.Pokladna.PokladniDoklad.TisknutoFM(iID) Then
             InfoLabel1.InfoType = Core.InfoLabel.InfoLabelType.EditData
             InfoLabel1.UnlockButton = True
@@ -50,7 +50,7 @@ Public Class Add_VydajovyDoklad
             InfoLabel1.SetInfoText("Doklad je tisknut přes fiskální modul. Nelze provádět změny", Me.Height)
             DisableCtrl()
 
-        Else
+        ElseIf Not Core.Periody.Overovani.Uzamceno(DT_Zavedeni.Value) Then
             InfoLabel1.ResetInfoText()
             EnableCtrl()
 
@@ -288,7 +288,7 @@ Public Class Add_VydajovyDoklad
                 ' An ID below 1 means no employee is chosen; the control uses -1 for none.
                 If CtlUzivatel1.IDOsoba < 1 Then
                     Ixleza.Controls.UI.MsgboxTranslated("Zaměstnanec musí být určen.", MsgBoxStyle.Information, Nothing, "")
-                    AX_Zakaznik1.TxtHledatFirmu.Focus()
+                    CtlUzivatel1.Focus()
                     Return False
                 End If
 
@@ -365,6 +365,7 @@ Public Class Add_VydajovyDoklad
     ''' as an expense in this voucher's currency.
     ''' </summary>
     Private Sub BtnOKNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOKNew.Click
+        If ValidateForm() = False Then Exit Sub
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
         NETCore.Pokladna.PokladniDoklad.GetInterface.Add(NETCore.Pokladna.Enums.TypPohybu.Vydaj, NETCore.Pokladna.PokladniDoklad.IDMena(iID))
@@ -375,6 +376,7 @@ Public Class Add_VydajovyDoklad
     ''' with a temporary number.
     ''' </summary>
     Private Sub BtnOKKopie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOKKopie.Click
+        If ValidateForm() = False Then Exit Sub
         Ulozit()
         AddNewMode = True
         iID = NETCore.Database.NewID("DOKLADY_PrijmoveDoklady")
@@ -385,6 +387,7 @@ Public Class Add_VydajovyDoklad
     ''' Saves first so the printout reads the stored data.
     ''' </summary>
     Private Sub btnTisk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTisk.Click
+        If ValidateForm() = False Then Exit Sub
         Ulozit()
         AddNewMode = False
         Dim Tisk As New Tisk_VydajovyDoklad(iID)
