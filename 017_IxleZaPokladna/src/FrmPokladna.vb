@@ -60,7 +60,7 @@ Public Class FrmPokladna : Inherits IForm
                 Me.IFormMainBar1.AddSearchColumn("Plátce/příjemce", "Nazev_Firmy")
                 Me.IFormMainBar1.AddDateColumn("Datum příjmu/výdeje", "Datum")
 
-                If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(120, False) Then IToolbar1.Tools("TypePersonal").SharedProps.Enabled = True
+                If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(120, False) Then IToolbar1.Tools("TypePersonal").SharedProps.Enabled = False
                 If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(122, False) Then IToolbar1.Tools("TypeBranch").SharedProps.Enabled = False
                 If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(123, False) Then IToolbar1.Tools("TypeCompany").SharedProps.Enabled = False
 
@@ -188,11 +188,16 @@ Public Class FrmPokladna : Inherits IForm
             '------- vytvoreni stavovych ikon v apearance kolekci ---------------
             Me.CreateRowAppearances()
             cmd = New SqlCommand(txtQry, Core.NETCore.Database.Connection)
-            dtb = New DataTable
-            ' Load reads the reader to the end before the command is closed on the next lines.
-            dtb.Load(cmd.ExecuteReader)
-            Me.Grd.DataSource = dtb
-            Core.NETCore.Database.Close(cmd)
+            Dim rd As SqlDataReader = Nothing
+            Try
+                dtb = New DataTable
+                ' Load reads the reader to the end before the command is closed in the Finally block.
+                rd = cmd.ExecuteReader
+                dtb.Load(rd)
+                Me.Grd.DataSource = dtb
+            Finally
+                Core.NETCore.Database.Close(rd, cmd)
+            End Try
 
 
             ' These are set after binding because the columns exist only once the table is loaded.
@@ -765,6 +770,7 @@ Public Class FrmPokladna : Inherits IForm
                 tp.Tag = iIDUzivatel
                 tp.Nacist()
                 tp.ShowDialog()
+                tp.Dispose()
             Case "OpenTray"
 
                 ' Only the Quido interface can open the drawer; any other interface type does
@@ -861,8 +867,8 @@ Public Class FrmPokladna : Inherits IForm
         ' After every click, the main bar captions are synced to the tool selected in each option
         ' set.
         If Me.IToolbar1.OptionSets.Exists("Type") Then IFormMainBar1.CustomMenus("Type").Text = Me.IToolbar1.OptionSets("Type").SelectedTool.SharedProps.Caption
-        If Me.IToolbar1.OptionSets.Exists("OptCurrency") Then IFormMainBar1.CustomMenus("Currency").Text = Me.IToolbar1.OptionSets("OptCurrency").SelectedTool.SharedProps.Caption
-        If Me.IToolbar1.OptionSets.Exists("OptUser") Then IFormMainBar1.CustomMenus("User").Text = Me.IToolbar1.OptionSets("OptUser").SelectedTool.SharedProps.Caption
+        If Me.IToolbar1.OptionSets.Exists("OptCurrency") AndAlso Me.IToolbar1.OptionSets("OptCurrency").SelectedTool IsNot Nothing Then IFormMainBar1.CustomMenus("Currency").Text = Me.IToolbar1.OptionSets("OptCurrency").SelectedTool.SharedProps.Caption
+        If Me.IToolbar1.OptionSets.Exists("OptUser") AndAlso Me.IToolbar1.OptionSets("OptUser").SelectedTool IsNot Nothing Then IFormMainBar1.CustomMenus("User").Text = Me.IToolbar1.OptionSets("OptUser").SelectedTool.SharedProps.Caption
 
     End Sub
 
