@@ -75,8 +75,9 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
                 End If
             End If
         End If
+        Frm.Dispose()
 
-
+        Return ID
     End Function
 
     ''' <summary>
@@ -113,7 +114,11 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
                 Form = New Add_PocatecniStav(ID)
             Case Else
                 ' Only income, expense, transfer and opening-balance forms exist here. The record
-                ' above is already written when this exit is taken.
+                ' above is removed again before this exit is taken.
+                Cmd = New SqlClient.SqlCommand("DELETE DOKLADY_PrijmoveDoklady WHERE ID=@ID", Core.NETCore.Database.Connection)
+                Cmd.Parameters.AddWithValue("@ID", ID)
+                Cmd.ExecuteNonQuery()
+                Core.NETCore.Database.Close(Cmd)
                 Exit Function
         End Select
 
@@ -131,6 +136,7 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
             End If
         End If
 
+        Return ID
     End Function
 
     ''' <summary>
@@ -185,6 +191,7 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
                 End If
             End If
         End If
+        Frm.Dispose()
     End Function
 
     ''' <summary>
@@ -212,8 +219,7 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
                 ElseIf Frm.OptPrevodz.Checked = True Then
                     Typ = Core.NETCore.Pokladna.Enums.TypPohybu.PrevodDo
                 ElseIf Frm.optKontrola.Checked = True Then
-                    ' -1 matches no case below, so a record is still created but the method
-                    ' returns -1 without opening a form.
+                    ' -1 marks the control type, which has its own case below.
                     Typ = -1
                 End If
             End If
@@ -247,6 +253,8 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
                 Form = New Add_Prevod_do(ID, True)
             Case Core.NETCore.Pokladna.Enums.TypPohybu.PocatecniStav
                 Form = New Add_PocatecniStav(ID)
+            Case -1
+                Form = New Add_Kontrola(ID, True)
             Case Else
                 Return -1
         End Select
@@ -265,9 +273,7 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
             End If
         End If
 
-
-
-
+        Return ID
     End Function
 
     ''' <summary>
@@ -303,6 +309,10 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
         ' Closed before the form is shown. A SqlClient connection without MARS allows only one
         ' open data reader, and the form may query the same connection.
         Core.NETCore.Database.Close(Reader, Cmd)
+
+        If Form Is Nothing Then
+            Exit Sub
+        End If
 
         If Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(Core.CurrentConnection.mdCurrent.User.ID) = True Then
             Core.NETCore.UserInterface.MainForm.GetNew().AddForm(CType(Form, Ixleza.Controls.IForm))
@@ -343,9 +353,11 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
                 Case Core.NETCore.Pokladna.Enums.TypPohybu.PrijmovySeznam
                     Form = New Tisk_PrijmovyDoklad(ID)
                     Form.ShowDialog()
+                    Form.Dispose()
                 Case Core.NETCore.Pokladna.Enums.TypPohybu.VydajovySeznam
                     Form = New Tisk_VydajovyDoklad(ID)
                     Form.ShowDialog()
+                    Form.Dispose()
                 Case Else
                     Ixleza.Controls.UI.MsgboxTranslated("Nepodporovaný typ dokladu pro tisk. ", MsgBoxStyle.Information, Nothing, "")
             End Select
