@@ -699,6 +699,7 @@ Public Class Pokladni_Kniha
                 UCPK.Tag = iIDUzivatel
                 UCPK.Nacist()
                 UCPK.ShowDialog()
+                UCPK.Dispose()
 
             Case "ZmenaPokladnika"
 
