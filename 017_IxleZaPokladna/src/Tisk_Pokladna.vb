@@ -39,7 +39,11 @@ Public Class Tisk_Pokladna
 
     Private Sub BtnTisk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnTisk.Click
         ' BtnTisk has DialogResult OK, so the dialog closes once this returns.
-        Print()
+        Try
+            Print()
+        Catch
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+        End Try
     End Sub
 
     Private Sub CboDokument_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboDokument.ValueChanged
