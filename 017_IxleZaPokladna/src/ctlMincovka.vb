@@ -212,12 +212,12 @@ Public Class ctlMincovka
     ''' </summary>
     Private Sub grd_CellChange(sender As Object, e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles grd.CellChange
         If e.Cell.Column.Key = "Pocet" Then
-            ' Commits the typed count to the row first, so that Value below reads the new count
-            ' and not the one from before the edit.
+            ' The count is read from the cell's Text, which holds the editor text while the count
+            ' is still being typed, so the total uses the new count.
             e.Cell.Row.Update()
             ' The row total is count times face value; e.g. a count of 3 on the "200" row gives
-            ' 600. The & "" turns a DBNull count into an empty string before cSysnum.
-            e.Cell.Row.Cells("Celkem").Value = Core.NETCore.Database.cSysnum(e.Cell.Row.Cells("Pocet").Value & "") * Core.NETCore.Database.cSysnum(e.Cell.Row.Cells("Hodnota").Value & "")
+            ' 600. The & "" turns a DBNull value into an empty string before cSysnum.
+            e.Cell.Row.Cells("Celkem").Value = Core.NETCore.Database.cSysnum(e.Cell.Text & "") * Core.NETCore.Database.cSysnum(e.Cell.Row.Cells("Hodnota").Value & "")
         End If
         VypocetPokladny()
     End Sub
@@ -234,11 +234,11 @@ Public Class ctlMincovka
         lblPokladna.Text = Format(iStav, "# ### ##0.00")
         lblRozdil.Text = Format(Celkem - iStav, "# ### ##0.00")
 
-        ' The difference is black only when the counted sum equals the recorded balance exactly.
+        ' The difference is black only when the counted sum equals the recorded balance to the cent.
         ' Otherwise it is crimson.
-        If Celkem = iStav Then
+        If Math.Round(Celkem - iStav, 2) = 0 Then
             lblRozdil.Appearance.ForeColor = Color.Black
-        ElseIf Celkem <> iStav Then
+        ElseIf Math.Round(Celkem - iStav, 2) <> 0 Then
             lblRozdil.Appearance.ForeColor = Color.Crimson
         End If
 
