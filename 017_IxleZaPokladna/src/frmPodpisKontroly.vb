@@ -94,7 +94,7 @@ Public Class FrmPodpisKontroly
                 e.Cancel = True
             End If
         Else
-            Me.Close()
+            e.Cancel = False
         End If
     End Sub
 End Class
