@@ -5,6 +5,7 @@ Imports ADODB
 Public Class FrmAddSmernice
 
     Public AddNewMode As Boolean = False
+    Private m_Ulozeno As Boolean = False
 #Region "Properties"
     Private m_ID_Parent As Integer
     Public Property p_Parent() As Integer
@@ -119,6 +120,7 @@ Public Class FrmAddSmernice
 
     Public Sub Ulozit()
         ' Errors are shown in a message box and not rethrown to the caller.
+        m_Ulozeno = False
         Try
             Dim rs As New ADODB.Recordset
             rs.Open("SELECT * from SMERNICE where ID=" & Val(Tag), CurrentConnection.mdCurrent.ADO, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
@@ -141,6 +143,7 @@ Public Class FrmAddSmernice
             End If
             rs.Close()
             rs = Nothing
+            m_Ulozeno = True
         Catch ex As Exception
             UI.MsgboxTranslated(ex.ToString, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
@@ -150,6 +153,11 @@ Public Class FrmAddSmernice
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         Ulozit()
+        ' The designer gives BtnOK DialogResult OK, so a failed save clears it to keep the dialog open.
+        If Not m_Ulozeno Then
+            Me.DialogResult = Windows.Forms.DialogResult.None
+            Return
+        End If
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
@@ -161,6 +169,7 @@ Public Class FrmAddSmernice
     End Sub
 
     Private Sub BtnCis_DPH_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCis_DPH.Click
+        If CboTrida.SelectedItem Is Nothing Then Return
         Dim frm As New frmAddRoot
         frm.Tag = Val(CboTrida.SelectedItem.DataValue)
         frm.Nacist()
@@ -168,7 +177,8 @@ Public Class FrmAddSmernice
     End Sub
 
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
-        ' The list is rebuilt from m_Vrstva, not from the control's new value.
+        ' The layer is taken from the control's new value and the list is rebuilt from it.
+        Layer = CInt(NumericUpDown1.Value)
         If m_Vrstva > 1 Then
             Nacist_Smernice(m_Vrstva)
         ElseIf m_Vrstva = 1 Then
