@@ -89,7 +89,7 @@ Public Class FrmSmernice
         Try
             e.Layout.Bands(0).Columns.Add(
            "KEY_ZRUSENO", "Platnost")
-            e.Layout.Bands(0).Columns("KEY_ZRUSENO").DataType = Type.GetType("String")
+            e.Layout.Bands(0).Columns("KEY_ZRUSENO").DataType = GetType(String)
             e.Layout.Bands(0).Columns("KEY_ZRUSENO").Hidden = False
             e.Layout.Bands(0).Columns("KEY_ZRUSENO").ProportionalResize = True
             e.Layout.Bands(0).Columns("KEY_ZRUSENO").Style = ColumnStyle.Default
@@ -308,6 +308,7 @@ Public Class FrmSmernice
         Set_Tlacitka()
     End Sub
     Private Sub mnItem_Add_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnItem_Add.Click
+        If DirectiveGrid.Selected.Rows.Count = 0 Then Exit Sub
         Dim v As Integer
         Dim frm_camo As New FrmAddSmernice
         frm_camo.Tag = Core.NETCore.Database.NewID("SMERNICE") '''' pridani noveho ID
@@ -336,13 +337,15 @@ Public Class FrmSmernice
         End If
     End Sub
     Private Sub mnItem_Delete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnItem_Delete.Click
+        If DirectiveGrid.Selected.Rows.Count = 0 Then Exit Sub
         If Core.NETCore.Database.DeleteRecord("SMERNICE", DirectiveGrid.Selected.Rows(0).Cells("ID").Value, True, "Opravdu odstranit vybranou směrnici?") Then
             nacist()
         End If
     End Sub
 
     Private Sub mnItem_Edit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnItem_Edit.Click
-        If DirectiveGrid.ActiveRow.Cells("ID_Vrstva").Value > 1 Then
+        If DirectiveGrid.Selected.Rows.Count = 0 Then Exit Sub
+        If DirectiveGrid.Selected.Rows(0).Cells("ID_Vrstva").Value > 1 Then
             Try
                 Dim frm_SMERNICE_UPR_PODS As FrmAddSmernice
                 frm_SMERNICE_UPR_PODS = New FrmAddSmernice
@@ -390,13 +393,13 @@ Public Class FrmSmernice
             row = CType(el.GetAncestor(GetType(RowUIElement)), RowUIElement)
             If row Is Nothing Then Exit Sub
         End If
-        If DirectiveGrid.Selected.Rows(0).Cells("ID_Vrstva").Value > 1 Then
+        If row.Row.Cells("ID_Vrstva").Value > 1 Then
             Dim frm_SMERNICE_UPR_PODS As FrmAddSmernice
             frm_SMERNICE_UPR_PODS = New FrmAddSmernice
-            frm_SMERNICE_UPR_PODS.Tag = DirectiveGrid.Selected.Rows(0).Cells("ID").Value
+            frm_SMERNICE_UPR_PODS.Tag = row.Row.Cells("ID").Value
             frm_SMERNICE_UPR_PODS.AddNewMode = False
-            frm_SMERNICE_UPR_PODS.p_Parent = DirectiveGrid.Selected.Rows(0).Cells("ID").Value
-            frm_SMERNICE_UPR_PODS.Layer = DirectiveGrid.Selected.Rows(0).Cells("ID_Vrstva").Value
+            frm_SMERNICE_UPR_PODS.p_Parent = row.Row.Cells("ID").Value
+            frm_SMERNICE_UPR_PODS.Layer = row.Row.Cells("ID_Vrstva").Value
             frm_SMERNICE_UPR_PODS.Nacist()
             If frm_SMERNICE_UPR_PODS.ShowDialog = DialogResult.OK Then
                 nacist()
@@ -404,7 +407,7 @@ Public Class FrmSmernice
         Else
             Dim frm_upr_trida As frmAddRoot
             frm_upr_trida = New frmAddRoot
-            frm_upr_trida.Tag = DirectiveGrid.Selected.Rows(0).Cells("ID").Value
+            frm_upr_trida.Tag = row.Row.Cells("ID").Value
             frm_upr_trida.AddNewMode = False
             frm_upr_trida.Nacist()
             If frm_upr_trida.ShowDialog = DialogResult.OK Then
