@@ -17,8 +17,9 @@ Public Class ctlHelp
             If Not (context Is Nothing) AndAlso Not (context.Instance Is Nothing) AndAlso Not (provider Is Nothing) Then
                 service = DirectCast(provider.GetService(GetType(System.Windows.Forms.Design.IWindowsFormsEditorService)), System.Windows.Forms.Design.IWindowsFormsEditorService)
                 If Not (service Is Nothing) Then
-                    Dim helpEditorForm As New frmHelEditor
-                    helpEditorForm.ShowDialog()
+                    Using helpEditorForm As New frmHelEditor
+                        helpEditorForm.ShowDialog()
+                    End Using
                 End If
 
             End If
