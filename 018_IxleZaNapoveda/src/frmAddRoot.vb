@@ -35,6 +35,7 @@ Public Class frmAddRoot
         rec = New ADODB.Recordset
 
         rec.Open("SELECT * from SMERNICE where ID=" & Val(Tag), Core.CurrentConnection.mdCurrent.ADO, CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockOptimistic)
+        Try
 
         ' Only an existing row with ID = Val(Tag) is updated, even in AddNewMode; if none matches,
         ' nothing is saved and no error is raised.
@@ -57,8 +58,11 @@ Public Class frmAddRoot
             rec.Update()
         End If
 
-        rec.Close()
-        rec = Nothing
+        Finally
+            If rec.EditMode <> EditModeEnum.adEditNone Then rec.CancelUpdate()
+            rec.Close()
+            rec = Nothing
+        End Try
     End Sub
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click

@@ -23,6 +23,11 @@ Public Enum DataTypeEnum
     adVarWChar = 202
 End Enum
 
+Public Enum EditModeEnum
+    adEditNone = 0
+    adEditInProgress = 1
+End Enum
+
 Public Enum ObjectStateEnum
     adStateClosed = 0
     adStateOpen = 1

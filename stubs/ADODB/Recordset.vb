@@ -95,6 +95,19 @@ Public Class Recordset
         End Get
     End Property
 
+    Public ReadOnly Property EditMode As EditModeEnum
+        Get
+            CheckOpen()
+            Return If(iChanged.Count = 0, EditModeEnum.adEditNone, EditModeEnum.adEditInProgress)
+        End Get
+    End Property
+
+    ''' <summary>Drops the values set on the current row and not yet written.</summary>
+    Public Sub CancelUpdate()
+        CheckOpen()
+        iChanged.Clear()
+    End Sub
+
     Public ReadOnly Property Fields As Fields
         Get
             CheckOpen()
