@@ -27,7 +27,7 @@ Public Class FrmLock
 
     Private Sub FrmLock_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         TxtPin.Focus()
-        LblInfo.Text = Translator.LocalizedString(37) & Format(Core.DateTime.ServerDateTime.ServerDate, "hh:mm") & ". " & Translator.LocalizedString(38) & Core.CurrentConnection.mdCurrent.User.UserName & "."
+        LblInfo.Text = Translator.LocalizedString(37) & Format(Core.DateTime.ServerDateTime.ServerDate, "HH:mm") & ". " & Translator.LocalizedString(38) & Core.CurrentConnection.mdCurrent.User.UserName & "."
     End Sub
 
     Private Sub FrmLock_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
