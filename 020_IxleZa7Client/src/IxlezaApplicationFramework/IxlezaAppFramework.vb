@@ -42,11 +42,15 @@ Public Class IxlezaAppFramework
             Application.Exit()
         Else
             ' Log-off only: the main window and every other form except the head form are closed.
-            ' Then LogIn runs again while the head form's modal loop keeps the process running.
+            ' The watcher is stopped and the logout saved, then LogIn runs again while the head
+            ' form's modal loop keeps the process running.
             DirectCast(Me.MainForm, Form).DialogResult = DialogResult.Retry
             DirectCast(Me.MainForm, Form).Close()
             DirectCast(Me.MainForm, Form).Dispose()
             Me.CloseOpendForms()
+            Events.UI.StopWatch()
+            Events.UI.LogOutUser()
+            Users.User.SaveLogOut()
             Me.LogIn()
         End If
     End Sub
@@ -57,7 +61,11 @@ Public Class IxlezaAppFramework
     ''' <remarks></remarks>
     Public Sub RestartApp()
         ' Starts a new instance from the fixed file name in the application folder. Kill ends this
-        ' process at once, so no FormClosing handler or ApplicationExit logout runs.
+        ' process at once, so no FormClosing handler or ApplicationExit logout runs; the logout
+        ' is saved here first.
+        Events.UI.StopWatch()
+        Events.UI.LogOutUser()
+        Users.User.SaveLogOut()
         Process.Start(My.Application.Info.DirectoryPath & "\IxleZa.7.Client.exe")
         Process.GetCurrentProcess.Kill()
     End Sub
