@@ -156,7 +156,7 @@ Public Class MainDockingPanes
                     iDocPanes.Add(dpn.Name.ToString, dpn)
                     AddHandler dpn.TextCaptionChanged, AddressOf TextCaptionChanged
 
-                    If Toolbar.Tools.Exists(asmType.FullName.ToString) = False Then
+                    If Toolbar.Tools.Exists("dcp_" & dpn.Name.ToString) = False Then
                         ' The "dcp_" prefix links this tool to the pane whose key is dpn.Name; the
                         ' handlers add or strip it.
                         tool = New Infragistics.Win.UltraWinToolbars.StateButtonTool("dcp_" & dpn.Name.ToString)
