@@ -106,6 +106,7 @@ Partial Public Class MainForm
                    "      FROM       GLOBAL_Nabidka_Favorites WHERE    GLOBAL_Nabidka_Favorites.ID_Uzivatel=@ID_Uzivatel AND Klic is not null and klic != '' ORDER BY SortIndex", Core.NETCore.Database.Connection)
         Cmd.Parameters.AddWithValue("@ID_Uzivatel", Core.CurrentConnection.mdCurrent.User.ID)
         Dim rsetR As System.Data.SqlClient.SqlDataReader = Cmd.ExecuteReader
+        Try
         Do While rsetR.Read
             ' The "_FAV" suffix keeps a favourite's tool key apart from the main menu tool with
             ' the same Klic.
@@ -131,8 +132,10 @@ Partial Public Class MainForm
             If Val(rsetR("BeginGroup") & "") = 1 Then pBar.Tools(rsetR("Klic") & "_FAV").InstanceProps.IsFirstInGroup = True
 
         Loop
+        Finally
         ' The reader is closed before any other command can use the shared connection.
         Core.NETCore.Database.Close(rsetR, Cmd)
+        End Try
 
         If Not toolbarNavigation.Tools.Exists("mnFavoritesPanel") Then
             ' The panel toggle is created once. Its checked state and the panel's visibility are
@@ -359,8 +362,8 @@ Partial Public Class MainForm
                         AppearanceOnLine.ForeColor = Color.White
                         AppearanceOnLine.Image = My.Resources.online_16
 
-                        lblConnectionState.Text = "ON-LINE (" & Core.CurrentConnection.mdCurrent.ConnectFile.DBServerName & "." & Core.CurrentConnection.mdCurrent.ConnectFile.DBDatabaseName & ")"
                     End If
+                    lblConnectionState.Text = "ON-LINE (" & Core.CurrentConnection.mdCurrent.ConnectFile.DBServerName & "." & Core.CurrentConnection.mdCurrent.ConnectFile.DBDatabaseName & ")"
                     lblConnectionState.Appearance = AppearanceOnLine
                 End If
             Case Core.NETCore.Events.Enums.Events.Eshop_Order_Received
