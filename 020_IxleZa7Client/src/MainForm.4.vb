@@ -1536,6 +1536,7 @@ Partial Public Class MainForm
                     ' The form opens modally, with a new instance each call. NewWindow is ignored,
                     ' and Result stays untouched.
                     F.ShowDialog()
+                    F.Dispose()
 
                 Case "CISELNIKY"
 
