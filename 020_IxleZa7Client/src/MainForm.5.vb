@@ -92,6 +92,7 @@ Partial Public Class MainForm
                                                   "  Number ", Database.Connection)
             cmd.Parameters.AddWithValue("@IDStredisko", CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko)
             Dim dr As SqlDataReader = cmd.ExecuteReader
+            Try
             While dr.Read
                 ' A tool key is registered only once in the toolbar's shared collection, so after
                 ' the first load an existing tool keeps the caption it was created with. Only a
@@ -112,8 +113,10 @@ Partial Public Class MainForm
                 ' Načítání dle parenta a ID_level = 2
                 NacistPodsklady(CInt(dr("ID")), ptool)
             End While
+            Finally
             ' Zavření db objektů
             Database.Close(dr, cmd)
+            End Try
 
             ' The empty case also covers a warehouse count of zero for the branch. The settings
             ' item below is added in both branches, so the menu is never left without an entry.
@@ -277,6 +280,7 @@ Partial Public Class MainForm
             ' Načítání středisek
             Dim cmd As New SqlCommand("SELECT ID,Number,Nazev from PROVOZOVNY_CIS_Strediska with (nolock)  order by Number", Database.Connection)
             Dim dr As SqlDataReader = cmd.ExecuteReader
+            Try
             While dr.Read
                 If Not toolbarNavigation.Tools.Exists(CStr(dr("ID")) & "_STR") Then
                     Dim t As New ButtonTool(CStr(dr("ID")) & "_STR")
@@ -285,8 +289,10 @@ Partial Public Class MainForm
                 End If
                 ptool.Tools.AddTool(CStr(dr("ID")) & "_STR")
             End While
+            Finally
             ' Zavření db objektů
             Database.Close(dr, cmd)
+            End Try
 
             ' On a new database with no branches, a placeholder "-1_STR" item keeps the menu
             ' usable and tells the user why it is empty.
