@@ -100,9 +100,10 @@ Partial Public Class MainForm
         End If
 
         If e.Tool.Key = "mnSettingFavorites" Then
-            Dim m As New frmFavoritesManager()
-            ' Favourites are reloaded only when the manager closes with OK.
-            If m.ShowDialog = Windows.Forms.DialogResult.OK Then Load_Favorites()
+            Using m As New frmFavoritesManager()
+                ' Favourites are reloaded only when the manager closes with OK.
+                If m.ShowDialog = Windows.Forms.DialogResult.OK Then Load_Favorites()
+            End Using
         End If
 
         Select Case e.Tool.Key
@@ -150,7 +151,9 @@ Partial Public Class MainForm
                 End If
             Case "Uhradit_Rozvoz"
                 If NETCore.Users.User.MaPokladnu Then
-                    Dim uh As New IxleZa.Vydej.frmUhradaParagonu : uh.ShowDialog()
+                    Using uh As New IxleZa.Vydej.frmUhradaParagonu
+                        uh.ShowDialog()
+                    End Using
                 Else
                     Ixleza.Controls.UI.MsgboxTranslated("Nemáte aktivní pokladnu. Nemůžete provádět úhradu paragonů.", MsgBoxStyle.Information)
                     ' No later block handles this key, so leaving here only ends the handler
@@ -269,9 +272,8 @@ Partial Public Class MainForm
 
         Select Case e.Tool.Key
 
-            ' This needs an active child window, because ActiveMdiChild is Nothing when none is
-            ' open.
-            Case "CloseCurrent" : Me.ActiveMdiChild.Close()
+            ' With no active child window (ActiveMdiChild is Nothing) nothing is closed.
+            Case "CloseCurrent" : If Me.ActiveMdiChild IsNot Nothing Then Me.ActiveMdiChild.Close()
 
             Case "CloseOther"
                 ' MdiChildren is a copy, so closing children inside the loop is allowed. Every
@@ -292,6 +294,7 @@ Partial Public Class MainForm
             Case "OpenInExternalWindows"                                                            'odpojení okna od rodičovského MDI
                 ' The welcome window always stays inside the main window. A detached child becomes
                 ' top-level, and the main form goes behind it so the child stays visible.
+                If Me.ActiveMdiChild Is Nothing Then Exit Select
                 If Me.ActiveMdiChild.Name <> "frmWelcome" Then
                     Me.ActiveMdiChild.MdiParent = Nothing
                     Me.SendToBack()
