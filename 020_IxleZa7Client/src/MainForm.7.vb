@@ -122,7 +122,7 @@ Partial Public Class MainForm
         Try
 
             ' Index 0 switches to public chat and index 1 to messages. Other tabs do nothing, and
-            ' any exception is ignored.
+            ' any exception is passed to the error handler.
             Select Case e.Tab.Index
                 Case 0
                     'tlačítko pro přepnutí na public chat
@@ -135,7 +135,7 @@ Partial Public Class MainForm
             End Select
 
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
@@ -252,7 +252,7 @@ Partial Public Class MainForm
         Me.Hide()
         Core.NETCore.Events.UI.UIUser.UserState = Core.NETCore.Events.Enums.ConnectedUserState.Locked
 
-        Dim Lock As New FrmLock()
+        Using Lock As New FrmLock()
 
         ' Only OK brings the form back and marks the user Unlocked. Cancelling or closing the lock
         ' dialog ends the application while the user is still marked Locked.
@@ -264,6 +264,7 @@ Partial Public Class MainForm
             IxlezaApplicationFramework.AppFramework.ActiveFramework.ExitApplication(False)
 
         End If
+        End Using
 
     End Sub
 
@@ -338,9 +339,9 @@ Partial Public Class MainForm
         ' with the ones in the other method.
         Me.UltraTabbedMdiManager1.TabGroupSettings.TabStyle = CType(6, Infragistics.Win.UltraWinTabs.TabStyle)
         ' The menu state must be read before the lines below hide it, because Minimize restores
-        ' from it. A second Maximize in a row records False, since the menu is already hidden by
-        ' then.
-        MenuVisible = MainFormMenu1.Visible
+        ' from it. A second Maximize in a row keeps the earlier value, since both menu parts are
+        ' already hidden by then.
+        If MainFormMenu1.Visible OrElse MainFormMenuPanel1.Visible Then MenuVisible = MainFormMenu1.Visible
         MainFormMenuPanel1.Visible = False
         MainFormMenu1.Visible = False
         Me.UltraSplitter1.Visible = False
