@@ -21,10 +21,10 @@ Public Class MainFormFavorites
 
 
         Dim reader As SqlDataReader = cmd.ExecuteReader
-
+        Try
         While reader.Read
             ' A null BeginGroup becomes "", which Val reads as 0, so no separator.
-            If Val(reader("BeginGroup") & "") = 1 Then
+            If Val(reader("BeginGroup") & "") = 1 AndAlso Not Me.UBFav.Groups(0).Items.Exists("SEP_" & CStr(reader("Klic"))) Then
                 ' The "SEP_" prefix keeps the separator's key distinct from its shortcut's key in
                 ' the same group.
                 Dim uei As UltraExplorerBarItem = Me.UBFav.Groups(0).Items.Add("SEP_" & CStr(reader("Klic")), Trim(reader("Nazev") & ""))
@@ -39,7 +39,9 @@ Public Class MainFormFavorites
             End If
 
         End While
+        Finally
         Core.NETCore.Database.Close(reader, cmd)
+        End Try
     End Sub
 
     Private Sub UltraExplorerBar2_ItemClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs) Handles UBFav.ItemClick
