@@ -125,11 +125,11 @@ Public Class MainFormMenu
                     If InStr(i.Text, txtSearch.Text, CompareMethod.Text) <> 0 Then
                         If GetKeyVisibilityForCurrentUser(i.Key) Then
                             i.Visible = True
+                            g.Expanded = True
                         End If
                     Else
                         i.Visible = False
 
-                        g.Expanded = True
                     End If
                 End If
             Next
