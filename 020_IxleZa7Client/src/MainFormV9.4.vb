@@ -243,12 +243,13 @@ Partial Public Class MainFormV9
         ' key. For example, "ORDERS_FAV" becomes "ORDERS".
         If e.Tool.Key Like "*_FAV" Then RunModule(Strings.Left(e.Tool.Key, e.Tool.Key.Length - 4))
         If e.Tool.Key = "mnSettingFavorites" Then
-            Dim FormFavoriteElm As New frmFavoritesManager
-            ' Favourites are reloaded only when the manager closes with OK. Cancel keeps the
-            ' current list.
-            If FormFavoriteElm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Load_Favorites()
-            End If
+            Using FormFavoriteElm As New frmFavoritesManager
+                ' Favourites are reloaded only when the manager closes with OK. Cancel keeps the
+                ' current list.
+                If FormFavoriteElm.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Load_Favorites()
+                End If
+            End Using
         End If
 
         'SESSION
@@ -270,11 +271,11 @@ Partial Public Class MainFormV9
             Case "webpages" : Process.Start("http://www.vendor.example")
             Case "ProgramUpdater"
                 Try
-                    ' The updater path is built from the current working directory, which may
-                    ' differ from the executable's folder. A failed start only shows a warning.
-                    Process.Start(Directory.GetCurrentDirectory() & "\ixleza_updater.exe", "/checknow")
+                    ' The updater path is built from the executable's folder. A failed start only
+                    ' shows a warning.
+                    Process.Start(Path.Combine(Windows.Forms.Application.StartupPath, "ixleza_updater.exe"), "/checknow")
                 Catch ex As Exception
-                    Ixleza.Controls.UI.MsgboxTranslated(MsgBoxStyle.Exclamation, MsgBoxStyle.OkOnly, Nothing, "")
+                    Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(6), MsgBoxStyle.Exclamation, Nothing, "")
                 End Try
         End Select
 
