@@ -10,6 +10,7 @@ Public Class ctlFavoritesV9
                                                                  "WHERE    GLOBAL_Nabidka_Favorites.ID_Uzivatel=@ID_Uzivatel AND Klic is not null and klic != '' ORDER BY SortIndex", Core.NETCore.Database.Connection)
         cmd.Parameters.AddWithValue("@ID_Uzivatel", CStr(Core.CurrentConnection.mdCurrent.User.ID))
         Dim datRead As SqlClient.SqlDataReader = cmd.ExecuteReader()
+        Try
         Do While datRead.Read
             ' Only the first row per key, in SortIndex order, is shown.
             If Not Me.lstFavorites.Items.Exists(datRead("Klic")) Then
@@ -19,7 +20,9 @@ Public Class ctlFavoritesV9
                 Me.lstFavorites.Items.Add(itmX)
             End If
         Loop
+        Finally
         Core.NETCore.Database.Close(datRead, cmd)
+        End Try
     End Sub
 
     Private Sub lstFavorites_ItemDoubleClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinListView.ItemDoubleClickEventArgs) Handles lstFavorites.ItemDoubleClick
@@ -45,5 +48,6 @@ Public Class ctlFavoritesV9
     Private Sub IFormButton1_Click(sender As System.Object, e As System.EventArgs) Handles IFormButton1.Click
         Dim frm As New frmFavoritesManager
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 End Class
