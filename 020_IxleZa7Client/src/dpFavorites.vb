@@ -62,10 +62,11 @@ Public Class dpFavorites
 
 #Region "Command Events"
     Private Sub IFormButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IFormButton1.Click
-        Dim frm As New frmFavoritesManager
-        ' The list is not reloaded when the dialog closes; it reloads only when MngMod_Refresh
-        ' arrives.
-        frm.ShowDialog()
+        Using frm As New frmFavoritesManager
+            ' The list is not reloaded when the dialog closes; it reloads only when MngMod_Refresh
+            ' arrives.
+            frm.ShowDialog()
+        End Using
     End Sub
 #End Region
 
