@@ -106,6 +106,7 @@ Public Class dpPhoneLines
     ''' </summary>
     Private Sub eh_eStartHandling() Handles SystemEvents.GlobalStartHandling
         PopulateLines()
+        If tmrCall IsNot Nothing Then tmrCall.Dispose()
         tmrCall = New Timers.Timer(500)
         tmrCall.Start()
     End Sub
@@ -137,24 +138,27 @@ Public Class dpPhoneLines
 
                     cmd.CommandText = cmdSQL
                     cmd.Connection = Core.NETCore.Database.Connection
+                    Dim iWaiting As Double = 0
                     rd = cmd.ExecuteReader
                     While rd.Read
                         ' Builds "Name : count | " per group. For example, "Sales : 2 | Support :
                         ' 0 | " becomes "Sales : 2 | Support : 0 " after trimming and dropping the
                         ' last character.
                         NazvySkupin &= Trim(rd("Line_Name") & "") & " : " & Val(rd("WaitingCalls") & "") & " | "
+                        iWaiting += Val(rd("WaitingCalls") & "")
                     End While
-                    NazvySkupin = Mid(Trim(NazvySkupin), 1, Trim(NazvySkupin).Length - 1)
+                    If Trim(NazvySkupin).Length > 0 Then NazvySkupin = Mid(Trim(NazvySkupin), 1, Trim(NazvySkupin).Length - 1)
 
-                    Me.IPaneLabel1.HeaderValue = CStr(Val(rd("WaitingCalls") & ""))
+                    Me.IPaneLabel1.HeaderValue = CStr(iWaiting)
 
                 ' PBX types without a queue show 0.
                 Case Else
                     Me.IPaneLabel1.HeaderValue = CStr(0)
             End Select
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
-            ' The reader and command are closed even when the empty Catch has swallowed an error.
+            ' The reader and command are closed even when the Catch has handled an error.
             Core.NETCore.Database.Close(rd, cmd)
             NazvySkupin = Nothing
         End Try
@@ -577,7 +581,11 @@ Public Class dpPhoneLines
     End Sub
 
     Private Sub tmrCall_Elapsed(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs) Handles tmrCall.Elapsed
-        Call CallTimer()
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New Action(AddressOf CallTimer))
+        Else
+            Call CallTimer()
+        End If
     End Sub
     ''' <summary>
     ''' Rewrites the Cas cell of every row from the stored start times. An exception ends the pass
@@ -669,7 +677,7 @@ Public Class dpPhoneLines
             End If
 
             If DockingPanesGrid1.Selected.Rows.Count = 1 Then
-                If DockingPanesGrid1.Selected.Rows(0).Cells("ID_Kontakt").Value > 0 Then
+                If Val(DockingPanesGrid1.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("SetZakaznik").SharedProps.Enabled = True
                 Else
                     UltraToolbarsManager1.Tools("SetZakaznik").SharedProps.Enabled = False
