@@ -12,6 +12,7 @@ Public Class dpReleaseAutorization
     Private WithEvents BG As New System.ComponentModel.BackgroundWorker
     Private WithEvents ATF As New Core.NETCore.Objednavky.AutoFinisher(CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, False)
     Dim Items As New List(Of Core.NETCore.Objednavky.AutoFinisher.OrderFinisher)
+    Private RefreshPending As Boolean = False
     Private Sub PopulateItems()
         ' Re-read on each load so the finisher uses the session's current centre and warehouse,
         ' not the ones captured when the field was created.
@@ -41,7 +42,7 @@ Public Class dpReleaseAutorization
     ''' </summary>
     Private Sub BG_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BG.DoWork
             ATF.LoadAutoFinisherData()
-            Items.Clear()
+            Dim Loaded As New List(Of Core.NETCore.Objednavky.AutoFinisher.OrderFinisher)
             For Each F As Core.NETCore.Objednavky.AutoFinisher.OrderFinisher In ATF.Finisher.Values
                 If F.ReleaseSuspended And F.IDStredisko = CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko Then
                     Dim canAdd As Boolean = False
@@ -54,13 +55,23 @@ Public Class dpReleaseAutorization
                             canAdd = True
                         End If
                     Next
-                    If canAdd Then Items.Add(F)
+                    If canAdd Then Loaded.Add(F)
                 End If
             Next
+            e.Result = Loaded
 
     End Sub
 
     Private Sub BG_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BG.RunWorkerCompleted
+
+        If e.Error IsNot Nothing Then
+            IPaneLabel1.HeaderText = TSaver.TranslateObject("Aktualizace selhala")
+            IPaneLabel1.HeaderDescription = e.Error.Message
+            IChartProgress1.StopProgress()
+            IFormButton1.Enabled = True
+            Exit Sub
+        End If
+        Items = CType(e.Result, List(Of Core.NETCore.Objednavky.AutoFinisher.OrderFinisher))
 
         Dim dt As New DataTable
             dt.Columns.Add("IDCustomer", GetType(Integer))
@@ -111,6 +122,10 @@ Public Class dpReleaseAutorization
 
         IChartProgress1.StopProgress()
         IFormButton1.Enabled = True
+        If RefreshPending Then
+            RefreshPending = False
+            PopulateItems()
+        End If
     End Sub
 
 
@@ -177,7 +192,11 @@ Public Class dpReleaseAutorization
         ' The dialog works on the same Items list. The pane reloads only when it closes with OK.
         Dim AF As New dpReleaseAuthorizeForm(Items, IDCustomer, IDRecipient)
         If AF.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            PopulateItems()
+            If BG.IsBusy Then
+                RefreshPending = True
+            Else
+                PopulateItems()
+            End If
         End If
         ' ShowDialog does not dispose the form on close, so it is disposed explicitly.
         AF.Dispose()
