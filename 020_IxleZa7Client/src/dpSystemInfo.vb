@@ -51,18 +51,16 @@ Public Class dpSystemInfo
     ''' Turns a byte count into text with KB, MB or GB, always with two decimals.
     ''' </summary>
     Private Function ReformatBytes(ByVal b As Long) As String
-        ' VB's / divides as floating point and the store into a Long rounds to the nearest whole
-        ' number, ties to even. So 1536 bytes gives 2 KB and 2560 bytes also gives 2 KB, and the
-        ' KB branch always prints ".00".
-        Dim kb As Long = b / 1024
-        ' The thresholds are in KB, but MB and GB divide by 1024. So 1000 < kb <= 1024 prints
-        ' below one, e.g. kb = 1010 gives "0.99 MB". kb = 2048 gives "2.00 MB", and kb = 3145728
-        ' gives "3.00 GB".
-        If kb <= 1000 Then
+        ' VB's / divides as floating point and kb keeps the fraction, so 1536 bytes gives
+        ' "1.50 KB".
+        Dim kb As Double = b / 1024
+        ' The thresholds are in KB and match the divisions by 1024, so MB and GB never print
+        ' below one. kb = 2048 gives "2.00 MB", and kb = 3145728 gives "3.00 GB".
+        If kb < 1024 Then
             Return Format(kb, "#0.00") & " KB"
-        ElseIf kb > 1000 And kb <= 1000000 Then
+        ElseIf kb >= 1024 And kb < 1024 * 1024 Then
             Return Format(kb / 1024, "#0.00") & " MB"
-        ElseIf kb > 1000000 Then
+        ElseIf kb >= 1024 * 1024 Then
             Return Format(kb / 1024 / 1024, "#0.00") & " GB"
         End If
         Return b.ToString()
@@ -133,6 +131,7 @@ Public Class dpSystemInfo
             li.Value = "MachineName"
             li.SubItems("Value").Value = .MachineName.ToString()
             li.SubItems("Unit").Value = ""
+            li.Group = lstProcesses.Groups("Other")
 
             If Not lstProcesses.Items.Exists("MainModule") Then
                 li = New Infragistics.Win.UltraWinListView.UltraListViewItem("MainModule")
@@ -152,7 +151,7 @@ Public Class dpSystemInfo
                 li = lstProcesses.Items("Modules")
             End If
             li.Value = "Modules"
-            li.SubItems("Value").Value = .Modules.ToString()
+            li.SubItems("Value").Value = .Modules.Count.ToString()
             li.SubItems("Unit").Value = ""
             li.Group = lstProcesses.Groups("Modules")
 
@@ -347,6 +346,7 @@ Public Class dpSystemInfo
             ' ReformatBytes.
             li.SubItems("Value").Value = .WorkingSet.ToString()
             li.SubItems("Unit").Value = ""
+            li.Group = lstProcesses.Groups("Other")
 
             If Not lstProcesses.Items.Exists("ProcessName") Then
                 li = New Infragistics.Win.UltraWinListView.UltraListViewItem("ProcessName")
