@@ -188,11 +188,11 @@ Public Class dpTaskScheduller
         Try
 
             ' Zero means no finished run, so a text is shown instead of a time. Example: 3725
-            ' seconds gives "01 hr 02 mn 05 sec". Only the Hours part of the TimeSpan is used, so
-            ' 90000 seconds gives "01 hr 00 mn 00 sec".
+            ' seconds gives "01 hr 02 mn 05 sec". Whole days are counted into the hours, so
+            ' 90000 seconds gives "25 hr 00 mn 00 sec".
             If e.Row.Cells("SpentSeconds").Value > 0 Then
                 Dim timeSpent = New TimeSpan(0, 0, e.Row.Cells("SpentSeconds").Value)
-                e.Row.Cells("Time").Value = Format(timeSpent.Hours, "#00") & " hr " & Format(timeSpent.Minutes, "#00") & " mn " & Format(timeSpent.Seconds, "#00") & " sec"
+                e.Row.Cells("Time").Value = Format(Math.Floor(timeSpent.TotalHours), "#00") & " hr " & Format(timeSpent.Minutes, "#00") & " mn " & Format(timeSpent.Seconds, "#00") & " sec"
             Else
                 e.Row.Cells("Time").Value = "No information."
             End If
