@@ -3,6 +3,7 @@ Imports Core.NETCore
 Imports Core.NETCore.UI
 Public Class frmFavoritesItemEdit
     Private iID As Integer
+    Private bUlozeno As Boolean
 
     ''' <summary>
     ''' ID is the GLOBAL_Nabidka_Favorites row to edit. It must be stored before Nacist runs,
@@ -83,7 +84,6 @@ Public Class frmFavoritesItemEdit
         cboZkratka.Items.Add(Shortcut.CtrlS, [Enum].GetName(GetType(Shortcut), Shortcut.CtrlS))
         cboZkratka.Items.Add(Shortcut.CtrlT, [Enum].GetName(GetType(Shortcut), Shortcut.CtrlT))
         cboZkratka.Items.Add(Shortcut.CtrlU, [Enum].GetName(GetType(Shortcut), Shortcut.CtrlU))
-        cboZkratka.Items.Add(Shortcut.CtrlB, [Enum].GetName(GetType(Shortcut), Shortcut.CtrlB))
         cboZkratka.Items.Add(Shortcut.CtrlW, [Enum].GetName(GetType(Shortcut), Shortcut.CtrlW))
         cboZkratka.Items.Add(Shortcut.CtrlY, [Enum].GetName(GetType(Shortcut), Shortcut.CtrlY))
         cboZkratka.Items.Add(Shortcut.CtrlZ, [Enum].GetName(GetType(Shortcut), Shortcut.CtrlZ))
@@ -115,6 +115,7 @@ Public Class frmFavoritesItemEdit
             sqlCom.Parameters.AddWithValue("@Popis", Strings.Left(txtPopis.Text, 100))
             sqlCom.ExecuteReader()
             Database.Close(sqlCom)
+            bUlozeno = True
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
@@ -122,9 +123,9 @@ Public Class frmFavoritesItemEdit
     End Sub
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
-        ' Ulozit handles its own errors, so the dialog closes with OK even when the save has
-        ' failed.
+        ' Ulozit handles its own errors; the dialog stays open when the save has failed.
         Ulozit()
+        If Not bUlozeno Then Exit Sub
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
