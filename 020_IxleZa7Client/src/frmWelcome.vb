@@ -160,8 +160,8 @@ Public Class frmWelcome
             End If
             Do While r.Read
                 ' The first four rows are always added. From the fifth row on, the loop stops at
-                ' the first row whose Datum_Narozeni is later than the first row's value.
-                If poc > 3 And Core.DateTime.mdDateTime.DateTimeFromString(r("Datum_Narozeni") & "") > zmena Then
+                ' the first row whose Datum_Narozeni falls on a later month and day than the first row's value.
+                If poc > 3 And Core.DateTime.mdDateTime.DateTimeFromString(r("Datum_Narozeni") & "").ToString("MMdd", Globalization.CultureInfo.InvariantCulture) > zmena.ToString("MMdd", Globalization.CultureInfo.InvariantCulture) Then
                     Exit Do
                 End If
                 uItem = uBar.Groups("SVATKYVYROCI").Items.Add("JINDY_" & r("ID"), Format(r("Datum_Narozeni"), "dd. MMMM") & " : " & r("Jmeno") & " " & r("Prijmeni"))
@@ -175,6 +175,11 @@ Public Class frmWelcome
     End Sub
 
     Private Sub NacistAkce()
+        With CType(Me.UltraExplorerBarContainerControl2, Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarContainerControl)
+            For i As Integer = .Controls.Count - 1 To 0 Step -1
+                .Controls(i).Dispose()
+            Next
+        End With
         CType(Me.UltraExplorerBarContainerControl2, Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarContainerControl).Controls.Clear()
         Dim ObsahVyska As Integer = 0
         Dim sqlc As System.Data.SqlClient.SqlCommand
@@ -184,7 +189,7 @@ Public Class frmWelcome
         Dim r As System.Data.SqlClient.SqlDataReader
         r = sqlc.ExecuteReader
         If r.HasRows = True Then
-            uBar.Groups("gAkce").Visible = True
+            uBar.Groups("gAkce").Visible = Core.Settings.User.WelcomePage.Zobrazit_Akce(Core.CurrentConnection.mdCurrent.User.ID)
             Do While r.Read
                 Dim ctlP As New ctlInfoPanel_Akce
                 ctlP.Nacist(r("ID"), r("Nazev") & "", r("Datum_Od") & " do " & r("Datum_Do"), r("Popis") & "", Val(r("DnyDoKonce") & ""))
