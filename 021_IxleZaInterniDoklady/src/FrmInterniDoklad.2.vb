@@ -29,15 +29,10 @@ Partial Public Class FrmInterniDoklad
     End Sub
 
     Private Sub nm_Castka_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nm_Castka.ValueChanged
-        ' In foreign-currency mode the foreign amount is local divided by the rate: 2500 / 25 =
-        ' 100. Otherwise it is local times the rate.
-        If ChkCiziMena.Checked = True Then
-            ' When the editor raises ValueChanged for this assignment, nm_Castka_Cizi_ValueChanged
-            ' writes nm_Castka back as foreign times rate.
-            nm_Castka_Cizi.Value = (nm_Castka.Value / nm_Kurz.Value)
-        Else
-            nm_Castka_Cizi.Value = (nm_Castka.Value * nm_Kurz.Value)
-        End If
+        ' The foreign amount is local divided by the rate: 2500 / 25 = 100. When the editor raises
+        ' ValueChanged for this assignment, nm_Castka_Cizi_ValueChanged writes nm_Castka back as
+        ' foreign times rate.
+        nm_Castka_Cizi.Value = (nm_Castka.Value / nm_Kurz.Value)
     End Sub
 
     Private Sub nm_Castka_Cizi_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nm_Castka_Cizi.ValueChanged
