@@ -42,7 +42,7 @@ Partial Public Class FrmInterniDoklad
                     "Text='" & CorrectSQLString(Text, 250) & "',  " & vbTab & vbTab & vbTab & _
                     "UD_Uzivatel =" & CStr(mdCurrent.User.ID) & ",  " & vbTab & vbTab & vbTab & _
                     "Datum_Vyhotoveni = GetDate(),  " & vbTab & vbTab & vbTab & _
-                    "ID_TypOperace =" & 0 & "  WHERE" & vbTab & vbTab & _
+                    "ID_TypOperace =" & IDTypOperace & "  WHERE" & vbTab & vbTab & _
                     "ID=" & NewID("UCTO_Denik")
             cmd.CommandText = iSQL
             ' A parameter whose value is Nothing counts as not supplied and the command fails, so
