@@ -116,6 +116,7 @@ Partial Public Class FrmInterniDoklad
             Me.NacistStavZpracovani()
         End Try
     End Sub
+    Private mbUlozeno As Boolean
     ''' <summary>
     ''' Ulášení záznmau.
     ''' </summary>
@@ -123,6 +124,7 @@ Partial Public Class FrmInterniDoklad
     Private Sub Ulozit()
         Dim objcmd As New SqlClient.SqlCommand
         Dim IDMenaCizi As Integer
+        mbUlozeno = False
 
         objcmd.Connection = NETCore.Database.Connection
 
@@ -155,12 +157,13 @@ Partial Public Class FrmInterniDoklad
             objcmd.CommandText += vbTab & "Datum_Splatnost=" & Database.cSQLDat(Me.DT_Splatnost.Value) & ", "
 
             ' Val keeps only the leading number, so "123/45" is stored as 123 and text with no
-            ' leading digits as 0. The constant and specific symbols below go through the same
-            ' step before being quoted.
+            ' leading digits as 0. The constant and specific symbols below are stored as typed.
             objcmd.CommandText += vbTab & "VariabilniSymbol=" & Val(Me.TxtVarSymbol.Text) & ", "
             objcmd.CommandText += vbTab & "ID_FormaUhrady=" & Me.CboFormaUhrady.SelectedItem.DataValue & ", "
-            objcmd.CommandText += vbTab & "KonstantniSymbol='" & Val(Me.TxtKonstSymbol.Text) & "', "
-            objcmd.CommandText += vbTab & "SpecifickySymbol='" & Val(Me.TxtSpecSymbol.Text) & "', "
+            objcmd.CommandText += vbTab & "KonstantniSymbol=@KonstantniSymbol, "
+            objcmd.CommandText += vbTab & "SpecifickySymbol=@SpecifickySymbol, "
+            objcmd.Parameters.AddWithValue("@KonstantniSymbol", Me.TxtKonstSymbol.Text)
+            objcmd.Parameters.AddWithValue("@SpecifickySymbol", Me.TxtSpecSymbol.Text)
 
             ' ID_Mena always gets this id. Without a foreign currency, ID_Mena_Cizi is set to the
             ' same id and the rate to 1.0.
@@ -206,9 +209,10 @@ Partial Public Class FrmInterniDoklad
             & "WHERE" _
             & vbTab & "ID=" & iID
 
-            ' Exceptions are handled below and not rethrown, so callers carry on the same way
-            ' whether or not the UPDATE ran.
+            ' Exceptions are handled below and not rethrown; callers check mbUlozeno to learn
+            ' whether the UPDATE ran.
             objcmd.ExecuteNonQuery()
+            mbUlozeno = True
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
@@ -287,6 +291,7 @@ Partial Public Class FrmInterniDoklad
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then ' kontrola a uložení dat
                 Ulozit()
+                If Not mbUlozeno Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -401,6 +406,7 @@ Partial Public Class FrmInterniDoklad
                 Exit Sub
             End If
             Ulozit()
+            If Not mbUlozeno Then Exit Sub
             ' From here on, cancelling the dialog keeps the row instead of deleting it.
             AddNewMode = False
         End If
@@ -412,6 +418,7 @@ Partial Public Class FrmInterniDoklad
                 Exit Sub
             End If
             Ulozit()
+            If Not mbUlozeno Then Exit Sub
             AddNewMode = False
         Else
             ' Unlike payments and printing, the journal button also saves an existing document,
@@ -428,6 +435,7 @@ Partial Public Class FrmInterniDoklad
                 Exit Sub
             End If
             Ulozit()
+            If Not mbUlozeno Then Exit Sub
             AddNewMode = False
         End If
         Dim dialog As New Tisk_InterniDoklad(Me.iID)
