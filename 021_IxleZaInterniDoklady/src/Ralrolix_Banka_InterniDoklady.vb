@@ -85,7 +85,7 @@ Public Class Ralrolix_Banka_InterniDoklady
                                 & "           DOKLADY.Kurz , " _
                                 & "           MenaCizi.Val_2 as Mena_Cizi, " _
                                 & "           VariabilniSymbol, " _
-                                & " CASE WHEN  abs(isnull(DOKLADY.Castka_Cizi, 0) - ISNULL(std_Uhrady.Castka_Cizi,0)) < 0.009 THEN 'Ano' ELSE 'NE' END as  Uhrazeno , " _
+                                & " CASE WHEN  abs(CASE WHEN isnull(DOKLADY.Castka_Cizi, 0) <> 0 THEN isnull(DOKLADY.Castka_Cizi, 0) - ISNULL(std_Uhrady.Castka_Cizi,0) ELSE isnull(DOKLADY.Castka, 0) - ISNULL(std_Uhrady.Castka,0) END) < 0.009 THEN 'Ano' ELSE 'NE' END as  Uhrazeno , " _
                                 & "           DOKLADY.Poznamka " _
                                 & "FROM       DOKLADY with (nolock) " _
                                 & "           LEFT OUTER JOIN " _
