@@ -53,7 +53,11 @@ Public Class Tisk_InterniDoklad
     ''' BtnTisk has DialogResult OK, so a modal dialog closes once printing returns.
     ''' </summary>
     Private Sub BtnTisk_Click(sender As System.Object, e As System.EventArgs) Handles BtnTisk.Click
-        Print()
+        Try
+            Print()
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        End Try
     End Sub
 
     Private Sub CboDokument_ValueChanged(sender As System.Object, e As System.EventArgs) Handles CboDokument.ValueChanged
@@ -124,6 +128,10 @@ Public Class Tisk_InterniDoklad
     End Sub
 
     Private Sub BtnSeting_Click(sender As System.Object, e As System.EventArgs) Handles BtnSeting.Click
-        Printing.UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
+        Try
+            Printing.UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        End Try
     End Sub
 End Class
