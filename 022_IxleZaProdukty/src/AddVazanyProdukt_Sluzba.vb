@@ -71,8 +71,9 @@ Public Class AddVazanyProdukt_Sluzba : Inherits Ixleza.Controls.IForm
             cm.ExecuteNonQuery()
 
         Catch ex As Exception
-            ' The error is reported and not rethrown, so the form still closes with OK.
+            ' The error is reported and not rethrown; DialogResult is reset so the form stays open.
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Me.DialogResult = Windows.Forms.DialogResult.None
         Finally
             Database.Close(cm)
         End Try
@@ -96,8 +97,13 @@ Public Class AddVazanyProdukt_Sluzba : Inherits Ixleza.Controls.IForm
     ''' </summary>
     Private Sub AddVazanyProdukt_Zbozi_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
-            If CtlServiceItem1.IDSluzba > 0 Then
+            If CtlServiceItem1.IDSluzba > 0 AndAlso cboStat.SelectedItem IsNot Nothing Then
                 Ulozit()
+                If Me.DialogResult <> Windows.Forms.DialogResult.OK Then e.Cancel = True
+            ElseIf CtlServiceItem1.IDSluzba > 0 Then
+                Ixleza.Controls.UI.MsgboxTranslated("Není vybrán stát.", MsgBoxStyle.Information, Nothing, "")
+                Me.DialogResult = Windows.Forms.DialogResult.None
+                e.Cancel = True
             Else
                 Ixleza.Controls.UI.MsgboxTranslated("Není zadána karta.", MsgBoxStyle.Information, Nothing, "")
                 Me.DialogResult = Windows.Forms.DialogResult.None
