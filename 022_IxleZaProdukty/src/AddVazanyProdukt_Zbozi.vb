@@ -6,6 +6,7 @@ Public Class AddVazanyProdukt_Zbozi
     Private iNewMode As Boolean = False
     Private iID As Int32 = -1
     Private iIDProdukt As Int32 = -1
+    Private iSaveFailed As Boolean = False
 
     Sub New(ByVal ID As Int32, ByVal IDProdukt As Int32, ByVal NewMode As Boolean)
 
@@ -60,6 +61,7 @@ Public Class AddVazanyProdukt_Zbozi
     ''' </summary>
     Private Sub Ulozit()
         Dim cmd As New System.Data.SqlClient.SqlCommand
+        iSaveFailed = False
         Try
             cmd.CommandText = _
             "UPDATE		SKLAD_Produkty_VazaneProdukty SET" & _
@@ -80,6 +82,7 @@ Public Class AddVazanyProdukt_Zbozi
             cmd.Connection = NETCore.Database.Connection
             cmd.ExecuteNonQuery()
         Catch ex As Exception
+            iSaveFailed = True
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             NETCore.Database.Close(cmd)
@@ -106,6 +109,11 @@ Public Class AddVazanyProdukt_Zbozi
             'Kontrola zda jsou vyplnena povinna pole
             If CtlProductGroup1.IDSkupina > 0 Then
                 Ulozit()
+                If iSaveFailed Then
+                    Me.DialogResult = Windows.Forms.DialogResult.None
+                    e.Cancel = True
+                    Exit Sub
+                End If
             Else
                 Ixleza.Controls.UI.MsgboxTranslated("Není zadána karta.", MsgBoxStyle.Information, Nothing, "")
                 Me.DialogResult = Windows.Forms.DialogResult.None 'pokud zadei neco neplatneho vratim form do puvodniho stavu => nezavre se
