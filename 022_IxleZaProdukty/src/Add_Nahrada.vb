@@ -5,6 +5,7 @@ Public Class Add_Nahrada
     Dim iID As Integer = -1
     Dim iIDSkupina As Integer = -1
     Dim AddNewMode As Boolean = False
+    Dim bUlozeniSelhalo As Boolean = False
 
     Public Sub New(ByVal ID As Integer, ByVal IDSkupina As Integer, ByVal AddNewMode As Boolean)
 
@@ -25,12 +26,12 @@ Public Class Add_Nahrada
     End Sub
 
     Private Sub Nacist()
+        Dim dbReader As SqlClient.SqlDataReader = Nothing
         Try
 
             Dim sSQL As String = "SELECT * from SKLAD_Produkty_Nahrady where ID=" & iID
             Dim dbcom As New SqlClient.SqlCommand(sSQL, NETCore.Database.Connection)
 
-            Dim dbReader As SqlClient.SqlDataReader
             dbReader = dbcom.ExecuteReader
             If dbReader.Read Then
                 ' Appending "" lets Val turn a DBNull column into 0 instead of throwing.
@@ -50,10 +51,12 @@ Public Class Add_Nahrada
 
 
         Catch ex As Exception
+            If dbReader IsNot Nothing AndAlso Not dbReader.IsClosed Then dbReader.Close()
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
     Public Sub Ulozit()
+        bUlozeniSelhalo = False
         Try
             Dim sSQL As String = "UPDATE" & _
                                 "         SKLAD_Produkty_Nahrady" & _
@@ -71,6 +74,7 @@ Public Class Add_Nahrada
             NETCore.Produkty.Skupina.ReplacingState(Me.CtlProductGroup1.IDSkupina) = True
 
         Catch ex As Exception
+            bUlozeniSelhalo = True
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
@@ -93,6 +97,7 @@ Public Class Add_Nahrada
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then '-- je-li potvrzeno
             If ValidateForm() Then
                 Ulozit()
+                If bUlozeniSelhalo Then e.Cancel = True
             Else
                 ' Cancelling the close keeps the dialog open so the user can correct the choice.
                 e.Cancel = True
