@@ -63,6 +63,7 @@ Public Class Add_ProduktAkcePolozka
             Database.Close(cmd)
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Me.DialogResult = System.Windows.Forms.DialogResult.None
         End Try
     End Sub
     Private Function ValidateForm() As Boolean
@@ -95,6 +96,9 @@ Public Class Add_ProduktAkcePolozka
             Case DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
+                    If Me.DialogResult = System.Windows.Forms.DialogResult.None Then
+                        e.Cancel = True
+                    End If
                 Else
                     Me.DialogResult = System.Windows.Forms.DialogResult.None
                     e.Cancel = True
