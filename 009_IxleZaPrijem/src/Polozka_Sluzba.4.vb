@@ -69,29 +69,27 @@ Partial Public Class Polozka_Sluzba
                 iSqlCommand += "Mnozstvi_Prijem=" & NETCore.Database.cSQLnum(Math.Abs(nmeMnozstvi.Value) * -1) & ", "
                 iSqlCommand += "ID_MJednotka=" & cboMJednotky.SelectedItem.DataValue & ", "
                 iSqlCommand += "Cena_MJ_Pult=" & "0" & ", "
-                ' In this branch home-currency amounts are rounded to 2 digits instead of
-                ' RoundDigits.
-                iSqlCommand += "Cena_MJ=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, 2) & ", "
+                iSqlCommand += "Cena_MJ=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 iSqlCommand += "Cena_MJ_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ_Cizi.Value) * -1) & ", "
 
-                iSqlCommand += "Cena_Celkem=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * -1, 2) & ", "
+                iSqlCommand += "Cena_Celkem=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * -1, NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 iSqlCommand += "Cena_Celkem_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem_Cizi.Value) * -1) & ", "
 
                 iSqlCommand += "Sleva_Procenta=" & "0" & ", "
                 iSqlCommand += "Sleva_Castka=" & "0" & ", "
                 iSqlCommand += "Sleva_Castka_Cizi=" & "0" & ", "
 
-                iSqlCommand += "Cena_MJ_PoSleve=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, 2) & ", "
+                iSqlCommand += "Cena_MJ_PoSleve=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 iSqlCommand += "Cena_MJ_PoSleve_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ_Cizi.Value) * -1) & ", "
 
-                iSqlCommand += "Cena_Celkem_PoSleve=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * -1, 2) & ", "
+                iSqlCommand += "Cena_Celkem_PoSleve=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * -1, NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 iSqlCommand += "Cena_Celkem_PoSleve_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_Celkem_Cizi.Value) * -1) & ", "
 
-                iSqlCommand += "Cena_MJ_Nakupni=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, 2) & ", "
+                iSqlCommand += "Cena_MJ_Nakupni=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_MJ.Value) * -1, NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
 
                 ' The VAT difference is made negative the same way. For example, 121 - 100 saves
                 ' -21.
-                iSqlCommand += "Cena_Celkem_DPH=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) * -1, 2) & ", "
+                iSqlCommand += "Cena_Celkem_DPH=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) * -1, NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 iSqlCommand += "Cena_Celkem_DPH_Cizi=" & NETCore.Database.cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH_Cizi.Value - nm_Cena_Celkem_Cizi.Value) * -1) & ", "
 
             End If
