@@ -104,8 +104,8 @@ Partial Public Class Import_CarKod
             vWork &= "Cena_Celkem_PoSleve_Cizi=" & cSQLnum(Math.Abs(CType(nm_Cena_PoSleve_Cizi.Value, Double)) * -1) & ", "
 
             vWork &= "Cena_MJ_Nakupni=" & cSQLnum(Math.Abs(CType(nm_Cena_MJ_PoSleve.Value, Double)) * -1, RoundDigits) & ", "
-            vWork &= "Cena_MJ_DPH=" & cSQLnum(Math.Abs(CType((nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value) / nmMnozstvi.Value, Double)) * -1, 2) & ", "
-            vWork &= "Cena_Celkem_DPH=" & cSQLnum(Math.Abs(CType(nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value, Double)) * -1, 2) & ", "
+            vWork &= "Cena_MJ_DPH=" & cSQLnum(Math.Abs(CType((nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value) / nmMnozstvi.Value, Double)) * -1, RoundDigits) & ", "
+            vWork &= "Cena_Celkem_DPH=" & cSQLnum(Math.Abs(CType(nm_Cena_PoSleve_SDPH.Value - nm_Cena_PoSleve.Value, Double)) * -1, RoundDigits) & ", "
 
             vWork &= "Cena_Celkem_DPH_Cizi=" & cSQLnum(Math.Abs(CType(nm_Cena_PoSleve_SDPH_Cizi.Value - nm_Cena_PoSleve_Cizi.Value, Double)) * -1) & ", "
 
