@@ -100,6 +100,7 @@ Partial Public Class Polozka_ZboziSN
                 SQL = SQL & "Cena_Celkem_PoSleve=" & cSQLnum(Math.Abs(Me.nm_Cena_PoSleve.Value) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "               'cena konečná celkem po slevě
                 SQL = SQL & "Cena_Celkem_PoSleve_Cizi=" & cSQLnum(Math.Abs(Me.nm_Cena_PoSleve_Cizi.Value) * -1) & ", "        'cena konečná celkem po slevě
 
+                SQL = SQL & "Cena_MJ_Nakupni=" & cSQLnum((Math.Abs(Me.nm_Cena_MJ_PoSleve.Value) + Math.Abs(Me.nmPriplatky.Value) / Math.Abs(Me.nmeMnozstvi.Value)) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 SQL = SQL & "Cena_MJ_DPH=" & cSQLnum(Math.Abs((Me.nm_Cena_PoSleve_SDPH.Value - Me.nm_Cena_PoSleve.Value) / Me.nmeMnozstvi.Value) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 SQL = SQL & "Cena_Celkem_DPH=" & cSQLnum(Math.Abs(Me.nm_Cena_PoSleve_SDPH.Value - Me.nm_Cena_PoSleve.Value) * -1, Core.NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 SQL = SQL & "Cena_Celkem_DPH_Cizi=" & cSQLnum(Math.Abs(Me.nm_Cena_PoSleve_SDPH_Cizi.Value - Me.nm_Cena_PoSleve_Cizi.Value) * -1) & ", "
