@@ -335,6 +335,8 @@ Public Class Polozka_ASTPriplatek
                 MySQLTxt = MySQLTxt & "Cena_Celkem_PoSleve=" & cSQLnum(Math.Abs(nm_Cena_Celkem.Value) * (-1), NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 MySQLTxt = MySQLTxt & "Cena_Celkem_PoSleve_Cizi=" & cSQLnum(Math.Abs(nm_Cena_Celkem_Cizi.Value) * (-1)) & ", "
 
+                MySQLTxt = MySQLTxt & "Cena_MJ_Nakupni=" & cSQLnum(Math.Abs(nm_Cena_MJ.Value) * (-1), NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
+
                 MySQLTxt = MySQLTxt & "Cena_MJ_DPH=" & cSQLnum(Math.Abs((nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) / nmeMnozstvi.Value) * (-1), NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 MySQLTxt = MySQLTxt & "Cena_Celkem_DPH=" & cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH.Value - nm_Cena_Celkem.Value) * (-1), NETCore.Doklady.Prijate.UI.RoundDigits) & ", "
                 MySQLTxt = MySQLTxt & "Cena_Celkem_DPH_Cizi=" & cSQLnum(Math.Abs(nm_Cena_PoSleve_SDPH_Cizi.Value - nm_Cena_Celkem_Cizi.Value) * (-1)) & ", "
