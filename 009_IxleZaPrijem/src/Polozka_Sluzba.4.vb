@@ -9,10 +9,13 @@ Imports Core
 Partial Public Class Polozka_Sluzba
     Inherits Ixleza.Controls.IForm
 
+    Private iUlozeniSelhalo As Boolean
+
 #Region "Funkce"
 
     '   Ulozi polozku
     Private Sub Ulozit()
+        iUlozeniSelhalo = False
         Dim iQuery As New SqlClient.SqlCommand
         iQuery.Connection = NETCore.Database.Connection
         Try
@@ -110,6 +113,7 @@ Partial Public Class Polozka_Sluzba
             iQuery.ExecuteNonQuery()
         Catch ex As System.Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            iUlozeniSelhalo = True
         Finally
             NETCore.Database.Close(iQuery)
         End Try

@@ -71,6 +71,7 @@ Partial Public Class Polozka_Sluzba
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -78,6 +79,7 @@ Partial Public Class Polozka_Sluzba
         If Me.DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() Then
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
