@@ -3,11 +3,14 @@ Imports Core.NETCore.Doklady.Prijate.Enums
 Partial Public Class Polozka_Ostatni
     Inherits Ixleza.Controls.IForm
 
+    Private iUlozeniSelhalo As Boolean
+
     ''' <summary>
     ''' Writes every field of the existing DOKLADY_Polozky row iID in one UPDATE. Any exception,
     ''' including a combo with no selected item, goes to the error handler and nothing is saved.
     ''' </summary>
     Private Sub Ulozit()
+        iUlozeniSelhalo = False
         Dim cmd As New Data.SqlClient.SqlCommand
         Dim sSQL As String
         cmd.Connection = Core.NETCore.Database.Connection
@@ -101,6 +104,7 @@ Partial Public Class Polozka_Ostatni
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            iUlozeniSelhalo = True
         Finally
             ' Runs even after a failure so the command is always released.
             Core.NETCore.Database.Close(cmd)

@@ -62,6 +62,7 @@ Partial Public Class Polozka_Ostatni
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() = True Then
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -70,6 +71,7 @@ Partial Public Class Polozka_Ostatni
         If Me.DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() = True Then
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
