@@ -6,6 +6,8 @@ Imports System.Math
 Partial Public Class Polozka_Cenina
     Inherits IForm
 
+    Private iUlozeniSelhalo As Boolean
+
     Private Sub btnCiselnikMJ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCiselnikMJ.Click
         Dim C As New Core.Ciselniky.Ciselnik
         Dim s As CoreOld.structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(Enums.Ciselniky.MJednotky, Val(cboMJednotky.SelectedItem.DataValue), Me, "")
@@ -14,6 +16,7 @@ Partial Public Class Polozka_Cenina
         If s.cn_ID <> -1 Then NETCore.Ciselniky.Ciselnik.FillList(Enums.Ciselniky.MJednotky, cboMJednotky, 1, s.cn_ID, False, " ", CoreOld.enums_CntrSortType.None, CoreOld.enums_CntrSortOrder.Ascending)
     End Sub
     Private Sub Ulozit()
+        iUlozeniSelhalo = False
 
         Dim Cmd As New Data.SqlClient.SqlCommand
         Cmd.Connection = Database.Connection
@@ -114,6 +117,7 @@ Partial Public Class Polozka_Cenina
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
+            iUlozeniSelhalo = True
         Finally
             ' The command is closed even when the update fails and the error is handled.
             Database.Close(Cmd)

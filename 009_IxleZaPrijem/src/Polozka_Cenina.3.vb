@@ -37,6 +37,7 @@ Partial Public Class Polozka_Cenina
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Call Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
 
             Else
                 e.Cancel = True
@@ -47,6 +48,7 @@ Partial Public Class Polozka_Cenina
         If Me.DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() Then
                 Call Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
 
             Else
                 e.Cancel = True
