@@ -168,9 +168,10 @@ Public Class Polozka_Korekce
 #Region "ULOZENI"
     ''' <summary>
     ''' This method issues an UPDATE, so the row with iID must already exist. In add mode a cancel
-    ''' deletes that row. If the UPDATE fails, the error is only reported and the form still closes.
+    ''' deletes that row. If the UPDATE fails, the error is reported and the form stays open.
     ''' </summary>
     Private Sub Ulozit()
+        iUlozeniSelhalo = False
         Dim oCmd As New SqlClient.SqlCommand
         Dim sSql As String
         oCmd.Connection = Database.Connection
@@ -236,6 +237,7 @@ Public Class Polozka_Korekce
             oCmd.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
+            iUlozeniSelhalo = True
         Finally
             Database.Close(oCmd)
         End Try
@@ -283,9 +285,11 @@ Public Class Polozka_Korekce
         ' True.
         If Me.DialogResult = System.Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then Ulozit() Else e.Cancel = True
+            If iUlozeniSelhalo Then e.Cancel = True
         End If
         If Me.DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() Then Ulozit() Else e.Cancel = True
+            If iUlozeniSelhalo Then e.Cancel = True
         End If
         If Me.DialogResult = System.Windows.Forms.DialogResult.Cancel Then
             If AddNewMode Then DeleteOnCancelNew()
@@ -335,6 +339,7 @@ Public Class Polozka_Korekce
 #End Region
 
     Dim iDivide As Boolean = False
+    Dim iUlozeniSelhalo As Boolean = False
     Dim iPrijatoNaSklad As Boolean = False
     Dim iLoaded As Boolean = False
 
