@@ -150,6 +150,7 @@ Partial Public Class Polozka_Majetek
         If Me.DialogResult = System.Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
             Else
                 'Formuláø obsahuje nevhodná data, zrušíme uzavírání
                 e.Cancel = True
@@ -160,6 +161,7 @@ Partial Public Class Polozka_Majetek
             'DR uloží položku a znovu vyvolá formuláø
             If ValidateForm() Then
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
             Else
                 'Formuláø obsahuje nevhodná data, zrušíme uzavírání
                 e.Cancel = True

@@ -4,9 +4,12 @@ Imports Core.NETCore.Database
 Partial Public Class Polozka_Majetek
     Inherits Ixleza.Controls.IForm
 
+    Private iUlozeniSelhalo As Boolean
+
 #Region "PROMENNE"
 
     Private Sub Ulozit()
+        iUlozeniSelhalo = False
         Dim cmd As New System.Data.SqlClient.SqlCommand
         cmd.Connection = Core.NETCore.Database.Connection
         Try
@@ -104,9 +107,10 @@ Partial Public Class Polozka_Majetek
             End If
 
         Catch ex As Exception
-            ' Errors are reported here and not rethrown, so the caller cannot tell that the save
+            ' Errors are reported here and not rethrown; iUlozeniSelhalo tells Closing that the save
             ' failed.
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            iUlozeniSelhalo = True
         Finally
             ' Runs on success and failure alike, after card generation too.
             Core.NETCore.Database.Close(cmd)
