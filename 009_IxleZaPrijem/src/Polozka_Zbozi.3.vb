@@ -8,6 +8,8 @@ Imports Core.NETCore.Doklady.Prijate
 Partial Public Class Polozka_Zbozi
     Inherits Ixleza.Controls.IForm
 
+    Private iUlozeniSelhalo As Boolean
+
 #Region " Methods "
 
 #Region " Load "
@@ -16,9 +18,11 @@ Partial Public Class Polozka_Zbozi
 
     ''' <summary>
     ''' Writes the edited line back to the row iID with one UPDATE. Any exception is passed to the
-    ''' error handler and not rethrown, so the caller cannot tell whether the save succeeded.
+    ''' error handler and not rethrown; a failed save sets iUlozeniSelhalo, and Closing keeps the
+    ''' dialog open.
     ''' </summary>
     Private Sub Ulozit()
+        iUlozeniSelhalo = False
 
         Try
 
@@ -152,6 +156,7 @@ Partial Public Class Polozka_Zbozi
         Catch ex As Exception
 
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            iUlozeniSelhalo = True
 
         End Try
 

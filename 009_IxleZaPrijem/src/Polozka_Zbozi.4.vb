@@ -506,6 +506,7 @@ Partial Public Class Polozka_Zbozi
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() = True Then
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -514,6 +515,7 @@ Partial Public Class Polozka_Zbozi
         If Me.DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() = True Then
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
