@@ -207,6 +207,7 @@ Partial Public Class Polozka_ZboziSN
         If DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -215,6 +216,7 @@ Partial Public Class Polozka_ZboziSN
         If DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() Then
                 Ulozit()
+                If iUlozeniSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If

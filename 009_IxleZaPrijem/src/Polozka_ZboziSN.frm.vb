@@ -9,11 +9,14 @@ Imports Core.NETCore.UI
 Partial Public Class Polozka_ZboziSN
     Inherits Ixleza.Controls.IForm
 
+    Private iUlozeniSelhalo As Boolean
+
     ''' <summary>
     ''' Saves the edited item as one UPDATE on the DOKLADY_Polozky row iID. Any exception goes to
     ''' ErrorHandler, and the cursor reset after the Try runs on failure too.
     ''' </summary>
     Private Sub Ulozit()
+        iUlozeniSelhalo = False
 
         ' DoEvents around the cursor change lets the wait cursor appear before the database work
         ' blocks the UI thread.
@@ -139,6 +142,7 @@ Partial Public Class Polozka_ZboziSN
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            iUlozeniSelhalo = True
         End Try
 
         ' DoEvents around the reset lets the default cursor appear straight away.
