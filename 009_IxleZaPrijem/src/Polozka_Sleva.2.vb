@@ -396,6 +396,7 @@ Partial Public Class Polozka_Sleva
         If Me.DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() Then
                 Ulozit()
+                If Not bUlozeno Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
