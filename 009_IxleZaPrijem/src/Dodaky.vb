@@ -258,8 +258,8 @@ Public Class Dodaky
 #Region " TOOLBAR KLICK "
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
         Try
-            ' Any exception thrown by a tool action is discarded here without a message; Add,
-            ' Delete and Nacist show their own errors, Edit does not.
+            ' An exception thrown by a tool action is reported here; Add, Delete and Nacist show
+            ' their own errors.
             Select Case e.Tool.Key
 
                 Case "Add"
@@ -280,7 +280,8 @@ Public Class Dodaky
                 Case "mnDoklad"
                     Core.NETCore.Doklady.Prijate.Doklad.GetNew.Open(Grd.Selected.Rows(0).Cells("ID_DodaciList").Value, CType(-1, Core.NETCore.Doklady.Prijate.Enums.OpenType))
             End Select
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 #End Region
