@@ -272,4 +272,19 @@ Public Class PrijemPolozkyTests
                  End Sub)
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID)))
     End Sub
+
+    ' Issue 115: Polozka_Zbozi.3.
+
+    <Fact>
+    Public Sub ReturnedGoodsItemSavedWithANegativePurchasePrice()
+        Dim IDPolozka As Integer
+        Dim ID = DokladSPolozkou(Core.NETCore.Doklady.Vydane.Enums.Druhy.FakturaBezneUhrazena, "FA-POL-VRAT", IDPolozka)
+        PolozkaVEditoru(ID, IDPolozka, Sub(Editor)
+                                           Find(Of RadioButton)(Editor, "optMinusem").Checked = True
+                                           Klik(Find(Of Control)(Editor, "BtnOK"))
+                                       End Sub)
+        ' Entered as a return, the purchase price is negative as the other amounts.
+        Assert.Equal(-200.0, CDbl(Value("SELECT Cena_Celkem FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka)))
+        Assert.Equal(-100.0, CDbl(Value("SELECT Cena_MJ_Nakupni FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka)))
+    End Sub
 End Class
