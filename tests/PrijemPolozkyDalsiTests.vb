@@ -264,4 +264,24 @@ Public Class PrijemPolozkyDalsiTests
             Assert.True(Okno.NastaveniStitek.Tisknout1ksStitku)
         End Using
     End Sub
+
+    ' Issue 115: Polozka_Zaloha.
+
+    <Fact>
+    Public Sub DepositPricedInTheHomeCurrencyIsConvertedAtTheInvoiceRate()
+        Value("UPDATE DOKLADY SET Kurz=25 WHERE ID=@ID", IDDoklad)
+        Pridat("Záloha", False,
+               Sub(Editor)
+                   Nastav(Editor, "TxtZaloha", "Záloha 009")
+                   Nastav(Editor, "nmeMnozstvi", 1)
+                   Jednotka(Editor)
+                   Dim Cena = Editor.Controls.Find("nm_Cena_MJ", True).First()
+                   Nastav(Editor, "nm_Cena_MJ", 250)
+                   GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Cena, {EventArgs.Empty})
+                   OK(Editor)
+               End Sub)
+        ' 250 at the rate 25 is 10 in the invoice's currency.
+        Assert.Equal(250.0, CDbl(Polozka("Cena_MJ")))
+        Assert.Equal(10.0, CDbl(Polozka("Cena_MJ_Cizi")))
+    End Sub
 End Class
