@@ -170,4 +170,17 @@ Public Class PrijemDokladyTests
             Value("DELETE FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", IDSklad)
         End Try
     End Sub
+
+    ' Issue 115: Prijem_Chyby.
+
+    <Fact>
+    Public Sub PRIJATE_DOKL_CHYBY_ShowsByHowManyPercentTheInvoicedPriceIsBelowTheList()
+        ' Invoiced at 150 against the list price of 200: 25 % below.
+        Faktura({IDProdukt1, 1, 5, 5, 5, 0, 0, 150, 200})
+        Using F As New FrmChyby
+            F.Show()
+            Application.DoEvents()
+            Assert.Equal(25.0, CDbl(Radky(F, "Prijem_Chyby1").Single().Cells("Cena_Rozdil_Procenta").Value), 2)
+        End Using
+    End Sub
 End Class
