@@ -517,7 +517,9 @@ Public Class Seznam_Doklady_Zalohy
             ' row-select click action normally has already selected it.
             Core.NETCore.Doklady.Prijate.Doklad.GetNew.Open(CInt(Val(Grd.Selected.Rows(0).Cells("ID").Value)), Core.NETCore.Doklady.Prijate.Enums.OpenType.Normal)
 
-        Catch : End Try
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        End Try
     End Sub
 
     Private Sub IxlezaCaption1_OnSearch() Handles IxlezaCaption1.OnSearch
