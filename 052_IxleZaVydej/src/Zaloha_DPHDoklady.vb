@@ -213,13 +213,16 @@ Public Class Zaloha_DPHDoklady
 
         ' The double-click opens a document only when the pointer is on a row or on an element
         ' inside one. Headers and empty grid area are ignored.
-        If Not TypeOf uiElement Is Infragistics.Win.UltraWinGrid.RowUIElement Then
-            Dim rowElement As Infragistics.Win.UltraWinGrid.RowUIElement = CType(uiElement.GetAncestor(GetType(Infragistics.Win.UltraWinGrid.RowUIElement)), Infragistics.Win.UltraWinGrid.RowUIElement)
+        Dim rowElement As Infragistics.Win.UltraWinGrid.RowUIElement = TryCast(uiElement, Infragistics.Win.UltraWinGrid.RowUIElement)
+        If rowElement Is Nothing Then
+            rowElement = CType(uiElement.GetAncestor(GetType(Infragistics.Win.UltraWinGrid.RowUIElement)), Infragistics.Win.UltraWinGrid.RowUIElement)
             If rowElement Is Nothing Then
                 Exit Sub
             End If
         End If
-
+        grid.Selected.Rows.Clear()
+        rowElement.Row.Selected = True
+        Set_Tlacitka()
         Edit()
     End Sub
 
