@@ -215,9 +215,9 @@ NalezenoPokracuj:
         ElseIf Me.OptZaloha.Checked Then
             '--------------------------------------------------------------------------------------------------
             Me.iID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.ZalohovaFaktura, Me.ctlDodavatel.IDKontakt, Me.ctlDodavatel.IDKontakt, CInt(Me.CboStredisko.SelectedItem.DataValue), Me.TxtCisloDokladu.Text, Me.DT_Vystaveni.Value, Me.DT_Splatnost.Value, Me.DT_DUZP.Value, Me.DT_DPH.Value, Me.ChkCiziMena.Checked, Me.ChkBezDPH.Checked, False, Me.nm_Rok_Mesic.Value, CInt(Me.Cbo_Mesic.SelectedItem.DataValue), CInt(Me.CboMena1.SelectedItem.DataValue), Me.nm_Kurz.Value, Me.nm_KurzDPH.Value)
-            Core.NETCore.Doklady.Prijate.Doklad.VariableSymbol(Me.iID) = Val(Me.TxtVarSymbol.Text)
 
             If Me.iID > 0 Then
+                Core.NETCore.Doklady.Prijate.Doklad.VariableSymbol(Me.iID) = Val(Me.TxtVarSymbol.Text)
                 Core.NETCore.Doklady.Prijate.Doklad.GetNew.Open(Me.iID)
             End If
             '--------------------------------------------------------------------------------------------------
@@ -515,7 +515,7 @@ NalezenoPokracuj:
     End Sub
 
     Private Sub ChooseEDIFile()
-        Dim OFD As New OpenFileDialog
+        Using OFD As New OpenFileDialog
 
         Dim itype As IxleZa.EDI.Import.ImportType = CInt(Me.cboEDIType.SelectedItem.DataValue)
 
@@ -618,6 +618,7 @@ NalezenoPokracuj:
                 Core.NETCore.UserInterface.UI.TaskHide()
             End If
         End If
+        End Using
     End Sub
 
     Private Sub chkUseEDI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUseEDI.CheckedChanged
@@ -682,6 +683,8 @@ NalezenoPokracuj:
                         dCelkem = dCena * dblMnozstvi
                         'Spočítáme slevu
                         dSleva = Me.ediFaktura.Faktura.Polozka(iItem).SlevaProcenta
+                        dCenaSleva = 0
+                        dCelkemSleva = 0
                         If dSleva > 0 Then
                             ' dCenaSleva ends up as the per-unit discount amount: dCena - (dCena -
                             ' dCena / 100 * dSleva) reduces to dCena * dSleva / 100. Example:
