@@ -201,7 +201,7 @@ Partial Class AddDokladWizard
     End Sub
 
     Private Sub ChooseEDIFile()
-        Dim fDialog As New OpenFileDialog
+        Using fDialog As New OpenFileDialog
         ' ObviTec files are CSV, and every other import type is XML. The "all files" filter
         ' stays available as the second choice.
         Dim itm As Import.ImportType = cboEDIType.SelectedItem.DataValue
@@ -283,6 +283,7 @@ Partial Class AddDokladWizard
             End If
 
         End If
+        End Using
     End Sub
 
     Private Sub chkUseEDI_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkUseEDI.CheckedChanged
