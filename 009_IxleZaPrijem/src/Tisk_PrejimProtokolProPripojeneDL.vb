@@ -55,7 +55,11 @@ Public Class Tisk_PrejimProtokolProPripojeneDL
     ''' DialogResult OK on this button closes the dialog after the handler.
     ''' </summary>
     Private Sub BtnTisk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTisk.Click
-        Print()
+        Try
+            Print()
+        Catch
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+        End Try
     End Sub
 
     ''' <summary>
