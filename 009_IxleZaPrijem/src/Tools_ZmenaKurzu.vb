@@ -25,10 +25,10 @@ Public Class Tools_ZmenaKurzu
     End Sub
 
     Private Sub Nacist()
+            Dim dr As SqlClient.SqlDataReader = Nothing
 
             Try
                 Dim command As SqlClient.SqlCommand
-                Dim dr As SqlClient.SqlDataReader
 
                 command = New SqlClient.SqlCommand("SELECT Kurz,ID_Mena_Cizi FROM DOKLADY with (nolock) WHERE ID=" & iIDDoklad, Core.NETCore.Database.Connection)
                 dr = command.ExecuteReader
@@ -48,6 +48,8 @@ Public Class Tools_ZmenaKurzu
 
             Catch ex As Exception
                 Core.NETCore.UI.ErrorHandler.HandleErr(ex,System.Reflection.MethodInfo.GetCurrentMethod)
+            Finally
+                If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
             End Try
     End Sub
 
