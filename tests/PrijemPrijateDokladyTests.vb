@@ -11,7 +11,7 @@ Imports IxleZa.Prijem
 ''' reopened and found in PRIJATE_DOKL_SEZNAM (a DUZP after the issue date refused), a goods item
 ''' added to it, its acceptance protocol opened and the item's product card opened from it; the list's
 ''' comparison with orders (CompareOrders); a supplier's delivery note edited and deleted from
-''' PRIJ_DOD_LIST.
+''' PRIJ_DOD_LIST, and its item check opening an item's group card.
 ''' </summary>
 <Collection("Start")>
 Public Class PrijemPrijateDokladyTests
@@ -261,6 +261,58 @@ Public Class PrijemPrijateDokladyTests
             Dialogy(Sub() Nastroj(Seznam, "Delete"), Odpoved(DialogResult.Yes))
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID=@ID", ID)))
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The delivery note's item check (Overeni: frmValidacePolozek) lists an item without a purchase
+    ''' price, and a double-click on it opens its group's card.
+    ''' </summary>
+    <Fact>
+    Public Sub PRIJ_DOD_LIST_ItemCheckOpensTheItemsGroup()
+        IDSkupina = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Typ, Kod_Zbozi) VALUES (1, 1, N'VAL-009') SELECT SCOPE_IDENTITY()"))
+        Dim IDProdukt = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, ID_Dodavatel) VALUES (2, " & IDSkupina & ", N'VAL-009', @ID) SELECT SCOPE_IDENTITY()", IDDodavatel))
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.DodaciList, IDDodavatel, IDDodavatel, 1, "DL-009-VAL", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        Value("INSERT INTO DOKLADY_Polozky (ID_DodaciList, ID_Typ, ID_Skupina, ID_Produkt, Mnozstvi_Prijem, Cena_MJ_PoSleve) VALUES (@ID, 1, " & IDSkupina & ", " & IDProdukt & ", 2, 0)", ID)
+        If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(102) Then Return
+        Dim Informace As String = Nothing, Kod As String = Nothing
+        Using F As New Seznam_PrijateDodaciListy
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Seznam_Doklady_DodaciListy)(F, "Seznam_Doklady_DodaciListy1")
+            Radek(Find(Of UltraGrid)(Seznam, "Grd"), ID)
+            Dialogy(Sub() Nastroj(Seznam, "Edit"),
+                    Sub(Editor)
+                        Dim Nav = Find(Of Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar)(Editor, "UltraExplorerBar1")
+                        Dim Item = Nav.Groups.Cast(Of Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup).SelectMany(Function(g) g.Items.Cast(Of Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem)).First(Function(i) i.Key = "Overeni")
+                        GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Nav, {New TreeNodeMouseClickEventArgs(Item, MouseButtons.Left, 1, 0, 0)})
+                        Editor.DialogResult = DialogResult.Cancel
+                    End Sub,
+                    Sub(Kontrola)
+                        ' The list loads in Load and pumps messages meanwhile: the item is taken once
+                        ' the loading has ended.
+                        Dim Polozky = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(Kontrola, "lstValidace")
+                        Dim Nacteno As New Timer With {.Interval = 100}
+                        AddHandler Nacteno.Tick, Sub()
+                                                     If Polozky.Items.Count = 0 OrElse Find(Of Control)(Kontrola, "pg1").Visible Then Return
+                                                     Nacteno.Dispose()
+                                                     Dim Polozka = Polozky.Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).Single()
+                                                     Informace = CStr(Polozka.SubItems("Informace").Value)
+                                                     Polozka.Selected = True
+                                                     Try
+                                                         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Polozky, {EventArgs.Empty})
+                                                     Finally
+                                                         Kontrola.DialogResult = DialogResult.Cancel
+                                                     End Try
+                                                 End Sub
+                        Nacteno.Start()
+                    End Sub,
+                    Sub(Karta)
+                        Kod = Find(Of Control)(Karta, "TxtKodZbozi").Text
+                        Karta.DialogResult = DialogResult.Cancel
+                    End Sub)
+        End Using
+        Assert.StartsWith("Není uvedena nákupní/skladová cena", Informace)
+        Assert.Equal("VAL-009", Kod)
     End Sub
 
     ''' <summary>
