@@ -355,6 +355,7 @@ Public Class Exporter
             Case Else
                 AdoSQLFiles.Open("Provider=SQLOLEDB.1;Persist Security Info=False;User ID=sa;Initial Catalog=sn_data;Data Source=" & CallRecorderSQLStoreServerIPAdress.ToString & ";Use Procedure for Prepare=1;Auto Translate=True;Packet Size=4096;Workstation ID=WORKSTATION01;Use Encryption for Data=False;Tag with column collation when possible=False", CallRecorderSQLStoreUser.ToString, CallRecorderSQLStorePassword.ToString)
                 SendAudioFile(FolderName, MailTo, MailSubject, MailText)
+                AdoSQLFiles.Close()
         End Select
     End Sub
 
