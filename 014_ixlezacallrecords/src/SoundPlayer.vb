@@ -51,6 +51,7 @@ Public Class SoundPlayer
                 Case Else
                     Me.AdoSQLFiles.Open("Provider=SQLOLEDB.1;Persist Security Info=False;User ID=sa;Initial Catalog=sn_data;Data Source=" & Setting.SettingForCallRecorder.CallRecorderSQLStoreServerIPAdress.ToString & ";Use Procedure for Prepare=1;Auto Translate=True;Packet Size=4096;Workstation ID=WKS01;Use Encryption for Data=False;Tag with column collation when possible=False", Setting.SettingForCallRecorder.CallRecorderSQLStoreUser.ToString, Setting.SettingForCallRecorder.CallRecorderSQLStorePassword.ToString)
                     Call ExportAudioFiles()
+                    Me.AdoSQLFiles.Close()
             End Select
 
         Catch ex As Exception
