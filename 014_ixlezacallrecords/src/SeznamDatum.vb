@@ -108,6 +108,7 @@ Public Class SeznamDatum
         Next
         Dim prehravac As New SoundPlayer(zaznamy)
         prehravac.ShowDialog()
+        prehravac.Dispose()
 
         Me.Nacist()
     End Sub
@@ -154,6 +155,7 @@ Public Class SeznamDatum
             Dim exp As New Exporter(zaznamy)
             exp.SendbyEmail(form.MailTo, form.MailSubject, form.MailText)
         End If
+        form.Dispose()
 
 
     End Sub
