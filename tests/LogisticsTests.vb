@@ -276,6 +276,8 @@ Public Class LogisticsTests
                 Assert.Equal(1, AnsweringMessageBoxes(Sub() Click(Customers, "Odstranit"), DialogResult.Yes))
                 Assert.Equal(0, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty WHERE ID=@p0", Branch)))
                 Assert.Equal(Pocet - 1, Grid.Rows.Count)
+                ' No row is selected now: Delete is off, so a second click can't act on another row.
+                Assert.False(FindAll(Of ToolStrip)(Customers).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = "Odstranit").Enabled)
             End Using
         Finally
             Value("DELETE FROM DOKLADY_Prijemky WHERE ID=@p0; DELETE FROM SYSTEM_Kontakty WHERE ID IN (@p1, @p2, @p3)", Note, Alfa, Branch, Beta)
