@@ -38,7 +38,7 @@ Public Class Address
         Return root
     End Function
 
-    Private Shared Function StripCDataEnd(ByVal value As String) As String
+    Friend Shared Function StripCDataEnd(ByVal value As String) As String
         Do While value.Contains("]]>")
             value = value.Replace("]]>", "")
         Loop

@@ -15,7 +15,7 @@ Public Class IDNamePair
         elem.InnerXml = ID
         Dim n As XmlElement = doc.CreateElement("Name")
         ' Same CDATA handling as in Address: "]]>" is removed first.
-        n.InnerXml = "<![CDATA[" & Name.Replace("]]>", "") & "]]>"
+        n.InnerXml = "<![CDATA[" & Address.StripCDataEnd(Name) & "]]>"
 
         root.AppendChild(elem)
         root.AppendChild(n)
