@@ -619,7 +619,7 @@ Namespace RALMETEC
 
         Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
             Get
-                Return iList.Item(position)
+                Return iList.Item(position + 1)
             End Get
         End Property
 
@@ -702,7 +702,7 @@ Namespace RALMETEC
 
         Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
             Get
-                Return iList.Item(position)
+                Return iList.Item(position + 1)
             End Get
         End Property
 
@@ -780,7 +780,7 @@ Namespace RALMETEC
 
         Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
             Get
-                Return iList.Item(position)
+                Return iList.Item(position + 1)
             End Get
         End Property
 
@@ -878,7 +878,7 @@ Namespace RALMETEC
 
         Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
             Get
-                Return iList.Item(position)
+                Return iList.Item(position + 1)
             End Get
         End Property
 
@@ -959,7 +959,7 @@ Namespace RALMETEC
 
         Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
             Get
-                Return iList.Item(position)
+                Return iList.Item(position + 1)
             End Get
         End Property
 
@@ -1038,7 +1038,7 @@ Namespace RALMETEC
 
         Public ReadOnly Property Current() As Object Implements System.Collections.IEnumerator.Current
             Get
-                Return iList.Item(position)
+                Return iList.Item(position + 1)
             End Get
         End Property
 
