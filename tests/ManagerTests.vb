@@ -78,7 +78,8 @@ Public Class ManagerTests
     ''' <summary>
     ''' MANAGER_1 as the program opens it (the holder set as the application framework sets it):
     ''' the contact centre shows, and choosing a customer fills its credit panel with the unpaid
-    ''' invoice past its due date and its turnover panel with this month's invoiced amount.
+    ''' invoice past its due date and its turnover panel with this month's invoiced amount; a
+    ''' customer with no credit set shows a zero credit and the panel's bars.
     ''' </summary>
     <Fact>
     Public Sub ContactCentreShowsThePartnersCreditAndTurnover()
@@ -104,6 +105,18 @@ Public Class ManagerTests
             Assert.Equal(Format(10000.0, "# ### ##0"), Find(Of Control)(Kredit, "lblCelkem").Text)
             Assert.True(Find(Of Control)(Kredit, "picWarning").Visible)
             Assert.Equal(Format(3500.0, "# ### ##0"), Find(Of Control)(Obrat, "lblAktual").Text)
+
+            ' A customer with no credit set: the panel shows a zero credit and its bars.
+            Dim BezKreditu = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel, ID_Mena) VALUES (N'Test 016 C0', 0, 1, " &
+                                    Core.NETCore.WorldRegions.Currency.Currency.ID & ")")
+            Core.NETCore.Manager.Manager.GetInterface.ShowDefaultInterface(BezKreditu, 0)
+            Konec = Now.AddSeconds(20)
+            Do While Find(Of Control)(Kredit, "lblCelkem").Text <> Format(0.0, "# ### ##0") AndAlso Now < Konec
+                Application.DoEvents()
+            Loop
+            Application.DoEvents()
+            Assert.Equal(Format(0.0, "# ### ##0"), Find(Of Control)(Kredit, "lblCelkem").Text)
+            Assert.True(Find(Of Control)(Kredit, "pgBefore").Visible)
         Finally
             F.Close()
         End Try
