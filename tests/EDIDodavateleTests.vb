@@ -486,6 +486,26 @@ Public Class EDIDodavateleTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' ImportEDI of an invoice file whose items carry no item ID (-1): both invoices are listed and
+    ''' come with both their lines.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportEDI_InvoicesWhoseItemsHaveNoIDAreImportedWhole()
+        Value("UPDATE SYSTEM_Kontakty SET ICO=N'99887766' WHERE ID=@ID", Supplier)
+        Dim Invoices As New InterfaceDefinition.RALMETECInformation.InvoiceList
+        For Each Cislo In {"EDIONLINE-FA3", "EDIONLINE-FA4"}
+            Dim Invoice As New InterfaceDefinition.RALMETECInformation.Invoice(Invoices.Count + 1, "", 1, Cislo, Date.Today, Date.Today, Date.Today, "", "", "", 360, 435.6, 0, 435.6, False, "CZK", "CZK", 1, "") With {.DistributorRegNo1 = "99887766"}
+            For Each Klic In {"A", "B"}
+                Invoice.Items.Add(Klic, New InterfaceDefinition.RALMETECInformation.InvoiceItem(-1, 1, -1, -1, "SUP-100", "SUP-100", "", 2, 0, 90, 108.9, 180, 217.8, 180, "ks", "Filtr", "", "", -1, 21, "", "", ""))
+            Next
+            Invoices.Add(Invoice)
+        Next
+        ImportEDI(IxleZa.EDI.ImportEDI.ImportType.Invoices, Invoices.SaveToXML_Ixleza())
+
+        Assert.Equal(4, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=@ID)", Supplier)))
+    End Sub
+
 #End Region
 
 End Class
