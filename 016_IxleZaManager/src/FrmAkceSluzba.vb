@@ -393,7 +393,9 @@ Public Class FrmAkceSluzba
             ' This is the inverse of the discount formula. The extra percent is the total discount
             ' share minus the base discount. For example, 200 counter and 170 discounted with 10 %
             ' base gives 0.5 * 30 - 10 = 5 %.
-            nm_SlevaProcenta_Dalsi.Value = (100 / nmeCenaMJ_Pult.Value) * (nmeCenaMJ_Pult.Value - nmeCenaPoSleve_ZaMJ.Value) - nmeSlevaProc.Value
+            If nmeCenaMJ_Pult.Value <> 0 Then
+                nm_SlevaProcenta_Dalsi.Value = (100 / nmeCenaMJ_Pult.Value) * (nmeCenaMJ_Pult.Value - nmeCenaPoSleve_ZaMJ.Value) - nmeSlevaProc.Value
+            End If
             nmeCenaPoSleve_Celkem.Value = nmeCenaPoSleve_ZaMJ.Value * nmPozadavek.Value
             nmeSlevaCastka.Value = nmeCenaCelkem_Pult.Value - nmeCenaPoSleve_Celkem.Value
         Catch ex As Exception
