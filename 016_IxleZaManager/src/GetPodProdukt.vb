@@ -63,10 +63,12 @@ Partial Public Class GetPodProdukt
         Me.tbMain.SelectedTab = Me.tbMain.Tabs(0)
         Me.chkNakupniCeny.Checked = False
 
-        ' The price area is looked up only for contact IDs above 1. Otherwise iIDArea keeps the
-        ' value it already had.
+        ' The price area is looked up only for contact IDs above 1. Otherwise iIDArea is reset to
+        ' -1, also when the form is reused.
         If (IDKontakt > 1) Then
             Me.iIDArea = NETCore.Partneri.Partner.CenovaOblast(IDKontakt)
+        Else
+            Me.iIDArea = -1
         End If
 
         ' Check for params
