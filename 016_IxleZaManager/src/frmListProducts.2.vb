@@ -140,12 +140,12 @@ Partial Public Class frmListProducts
         ' These checks override the ones above, so the buttons follow the rounded text in the
         ' labels. For example, 0.04 shows as "0.0" and leaves its button disabled even though the
         ' raw value is above zero.
-        If Val(Me.lblRezervace.Text) > 0 Then
+        If CDbl(Me.lblRezervace.Text) > 0 Then
             btnUkazRezervace.Enabled = True
         Else
             btnUkazRezervace.Enabled = False
         End If
-        If Val(Me.lblObjednanouDodavatele.Text) > 0 Then
+        If CDbl(Me.lblObjednanouDodavatele.Text) > 0 Then
             btnUkazObjednavky.Enabled = True
         Else
             btnUkazObjednavky.Enabled = False
