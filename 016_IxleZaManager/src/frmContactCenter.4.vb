@@ -49,7 +49,7 @@ Partial Public Class frmContactCenter
     Private Sub btnTecDoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTecDoc.Click
         ' TecDoc needs at least 2 characters. Shorter text only shows the message and is not saved
         ' to history.
-        If txtHledat.Text.Length < 2 Then
+        If Trim(txtHledat.Text).Length < 2 Then
             Ixleza.Controls.UI.MsgboxTranslated("Hledaný text musí mít alespoň 2 písmena.")
         Else
             ' UULOZENI do historie hledaneho textu
