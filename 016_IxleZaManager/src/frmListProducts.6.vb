@@ -27,7 +27,7 @@ Partial Public Class frmListProducts
                 If Grd.Selected.Rows.Count > 0 AndAlso Core.NETCore.Warehouse.Prijemka.GetNew.FastInventaryAdd(Val(Grd.Selected.Rows.Item(0).Cells.Item("IDPodprodukt").Value & "")) Then Nacist()
             Case "FastInventaryRemove"
                 If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(7802) Then Exit Sub
-                If Core.NETCore.Warehouse.Vydejka.GetNew.FastInventaryRemove(Val(Grd.Selected.Rows.Item(0).Cells.Item("IDPodprodukt").Value & "")) Then Nacist()
+                If Grd.Selected.Rows.Count > 0 AndAlso Core.NETCore.Warehouse.Vydejka.GetNew.FastInventaryRemove(Val(Grd.Selected.Rows.Item(0).Cells.Item("IDPodprodukt").Value & "")) Then Nacist()
 
 
             Case "mn_SK"    ' Skladov karta
@@ -83,6 +83,7 @@ Partial Public Class frmListProducts
 #Region "Podpovdn ceny"
             Case "ZadatPult"
                 If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(35) Then Exit Sub
+                If Grd.Selected.Rows.Count = 0 Then Exit Sub
                 ' A locked card shows the notice to every user, but only supervisors may go on to
                 ' change the price.
                 If Core.NETCore.Produkty.Skupina.LockedByManager(iIDProdukt) Then
@@ -110,6 +111,7 @@ Partial Public Class frmListProducts
 
             Case "ZadatNakup"
                 If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(35) Then Exit Sub
+                If Grd.Selected.Rows.Count = 0 Then Exit Sub
                 Dim nakup As Double = Core.NETCore.Database.cSysnum(InputBox("Zadejte nákupní cenu", "Zadání nákupní ceny", "0"))
                 ' The purchase price is written first. The counter price and the product prices
                 ' for the same variant and area are then proposed in this order.
@@ -129,6 +131,7 @@ Partial Public Class frmListProducts
 
 
             Case "PriceInfo"
+                If Grd.Selected.Rows.Count = 0 Then Exit Sub
                 Dim frmPrice As New Core.frmPriceInfo(Grd.Selected.Rows.Item(0).Cells.Item("IDPodprodukt").Value, iIDKontakt, iIDPrijemce)
                 frmPrice.ShowDialog()
 
