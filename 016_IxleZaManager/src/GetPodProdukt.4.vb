@@ -264,11 +264,10 @@ Partial Public Class GetPodProdukt
   Private Sub PrintStitek(IDSkladkarta As Integer)
 
     Try
-      ' Printing errors are swallowed, so a failed label print leaves the dialog open and
-      ' unchanged.
+      ' A failed label print is reported and leaves the dialog open and unchanged.
       Core.Printing.UI.PrintDialog(203, IDSkladkarta, "Štítek na zboží", Me, -1)
     Catch ex As Exception
-
+      NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
     End Try
 
   End Sub
