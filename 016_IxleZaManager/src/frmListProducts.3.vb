@@ -319,7 +319,7 @@ Partial Public Class frmListProducts
             End If
 
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
 
