@@ -22,6 +22,7 @@ Public Class ManagerProduktyTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Ixleza.Controls.TSaver.ActiveLanguage = Language
         Value("DELETE FROM SKLAD_Kosik WHERE ID_Zakaznik" & Ours)
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt IN (SELECT ID FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'TEST016E%')")
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'TEST016E%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 016E%'")
     End Sub
@@ -130,5 +131,21 @@ Public Class ManagerProduktyTests
                                    Find(Of Button)(Seznam, "BtnOK").PerformClick()
                                End Sub)
         Assert.Equal(Zvoleny, CInt(Value("SELECT ID_Produkt FROM SKLAD_Kosik WHERE ID=@ID", Id)))
+    End Sub
+
+    ''' <summary>The card offers the group's reservations when they come to half a unit ("0,5").</summary>
+    <Fact>
+    Public Sub ClassicCardOffersAReservationBelowOneUnit()
+        Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016ER')")
+        Dim Produkt = Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, " & Skupina & ", N'TEST016EP7')")
+        Value("INSERT INTO SKLAD_Karty (ID_Produkt, ID_Sklad, MJ_Rezervace) VALUES (@ID, " & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & ", 0.5)", Produkt)
+        Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel) VALUES (N'Test 016E D', 0, 1)")
+        Dim Nabizi As Boolean
+        PridatSkupinu(Of IxleZa.Manager.GetPodProdukt)(Skupina, Zakaznik, Core.Settings.User.ConatactCenter.EProductListInterface.Classic,
+                               Sub(Seznam)
+                                   Nabizi = Find(Of Control)(Seznam, "btnRezervace").Enabled
+                                   Seznam.Close()
+                               End Sub)
+        Assert.True(Nabizi)
     End Sub
 End Class
