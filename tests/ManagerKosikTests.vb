@@ -171,4 +171,33 @@ Public Class ManagerKosikTests
             End Try
         End Using
     End Sub
+
+    ''' <summary>
+    ''' With central orders on, a row delivered from an empty stock (nothing available, nothing
+    ''' short) adds nothing to the two orders with the central warehouse; the row to order adds its 1.
+    ''' </summary>
+    <Fact>
+    Public Sub CentralOrdersGetNoItemOfZero()
+        Dim Sezeni = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Dim Posledni = CInt(Value("SELECT isnull(max(ID),0) FROM OBJEDNAVKY"))
+        Value("UPDATE PROVOZOVNY_CIS_Strediska SET CentralniObjednavky=1, CentralniObjednavky_IDStredisko=@ID, CentralniObjednavky_IDSklad=" & Sezeni.IDSklad & " WHERE ID=@ID", Sezeni.IDStredisko)
+        Try
+            Using F As New Form
+                Dim Produkt As Integer
+                Dim K = Kosik(F, Produkt)
+                Value("UPDATE SKLAD_Produkty SET ID_Dodavatel=" & K.IDPartner & " WHERE ID=@ID", Produkt)
+                K.Add(Produkt, 2, 0, 0, True, 120, 100, 0)
+                Value("UPDATE SKLAD_Kosik SET Mnozstvi_Objednavka=1, Mnozstvi_Pozadavek=0 WHERE ID=@ID", K.Add(Produkt, 1, 0, 0, True, 120, 100, 0))
+                Assert.Equal("", Zavrit(K, Sub(d) Find(Of Button)(d, "btnObjednavka").PerformClick()))
+                Dim Centralni = "SELECT count(*) FROM OBJEDNAVKY_Polozky WHERE ID_Produkt=@ID AND ID_Objednavka IN (SELECT ID FROM OBJEDNAVKY WHERE Meziskladova=1 AND ID>" & Posledni & ")"
+                Assert.Equal(2, CInt(Value(Centralni, Produkt)))
+                Assert.Equal(0, CInt(Value(Centralni & " AND Mnozstvi=0", Produkt)))
+            End Using
+        Finally
+            Value("UPDATE PROVOZOVNY_CIS_Strediska SET CentralniObjednavky=NULL, CentralniObjednavky_IDStredisko=NULL, CentralniObjednavky_IDSklad=NULL WHERE ID=@ID", Sezeni.IDStredisko)
+            Value("DELETE FROM OBJEDNAVKY_Polozky_Vazby WHERE ID_Polozka IN (SELECT ID FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka>@ID)", Posledni)
+            Value("DELETE FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka>@ID", Posledni)
+            Value("DELETE FROM OBJEDNAVKY WHERE ID>@ID", Posledni)
+        End Try
+    End Sub
 End Class
