@@ -192,6 +192,8 @@ Public Class PCLPokladniDoklady  : Inherits Core.NETCore.Pokladna.IxlezaInterfac
             End If
         End If
         Frm.Dispose()
+
+        Return ID
     End Function
 
     ''' <summary>
