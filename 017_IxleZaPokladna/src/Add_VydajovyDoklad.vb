@@ -392,6 +392,7 @@ Public Class Add_VydajovyDoklad
         AddNewMode = False
         Dim Tisk As New Tisk_VydajovyDoklad(iID)
         Tisk.ShowDialog()
+        Tisk.Dispose()
     End Sub
 
 #End Region
@@ -482,7 +483,7 @@ Public Class Add_VydajovyDoklad
         If Loaded = False Then Exit Sub
         If Divide = False Then
             nmCastkaZakladni.Value = nm_Castka.Value * nmKurz.Value
-        Else
+        ElseIf nmKurz.Value <> 0 Then
             nmCastkaZakladni.Value = nm_Castka.Value / nmKurz.Value
         End If
     End Sub
