@@ -264,7 +264,7 @@ Partial Public Class Add_PrijmovyDoklad
 
                 If Me.CtlUzivatel1.IDOsoba < 1 Then
                     Ixleza.Controls.UI.MsgboxTranslated("Zaměstnanec musí být určen.", MsgBoxStyle.Information, Nothing, "")
-                    Me.AX_Zakaznik1.TxtHledatFirmu.Focus()
+                    Me.CtlUzivatel1.Focus()
                     Return False
                 End If
 
@@ -375,6 +375,7 @@ Partial Public Class Add_PrijmovyDoklad
         Dim Tisk_PrijmovyDoklad1 As New Tisk_PrijmovyDoklad(iID)
 
         Tisk_PrijmovyDoklad1.ShowDialog()
+        Tisk_PrijmovyDoklad1.Dispose()
 
     End Sub
 
