@@ -223,6 +223,7 @@ Public Class Add_Prevod_do
         If Ret = Windows.Forms.DialogResult.OK Then
             NacistPodpis()
         End If
+        Frm.Dispose()
     End Sub
 
     Private Sub NacistPodpis()
