@@ -271,6 +271,33 @@ Public Class PokladnaTests
     End Sub
 
     ''' <summary>
+    ''' Vouchers of a locked month open locked, income and expense alike, and an unsigned transfer
+    ''' of another user's till opens read-only for a user who is no supervisor.
+    ''' </summary>
+    <Fact>
+    Public Sub UzamceneAPrevodyCizichPokladen_NelzeUlozit()
+        Dim Prijmovy = Voucher(1, 150, "Tržba uzamčená", New Date(2002, 3, 15))
+        Dim Vydajovy = Voucher(2, 40, "Nákup uzamčený", New Date(2002, 3, 15))
+        Dim Jiny = CInt(Value("INSERT INTO UZIVATELE (Jmeno, Prijmeni, Archivace, Je_Uzivatel, set_ID_Stredisko) VALUES (N'Eva', N'Pokladní', 0, 1, 1); SELECT SCOPE_IDENTITY()"))
+        Dim Prevod = Voucher(4, 200, "Převod Evin", IDUzivatel:=Jiny, IDUzivatel2:=1)
+        Value("UPDATE DOKLADY_PrijmoveDoklady SET Podepsano=0 WHERE ID=@ID", Prevod)
+        Value("INSERT INTO PERIODY_Uzamceni (Rok, Mesic) VALUES (2002, 3)")
+        Dim Jazyk = VHlavnimOkne()
+        Try
+            PCLPokladniDoklady.GetInterface.Open(Prijmovy)
+            Assert.False(Find(Of Control)(Application.OpenForms.OfType(Of Add_PrijmovyDoklad).Last, "BtnOK").Enabled)
+            PCLPokladniDoklady.GetInterface.Open(Vydajovy)
+            Assert.False(Find(Of Control)(Application.OpenForms.OfType(Of Add_VydajovyDoklad).Last, "BtnOK").Enabled)
+            Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(1, 1, -1, "Admin", "", False, "admin", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+            PCLPokladniDoklady.GetInterface.Open(Prevod)
+            Assert.False(Find(Of Control)(Application.OpenForms.OfType(Of Add_Prevod_do).Last, "BtnOK").Enabled)
+        Finally
+            ZHlavnihoOkna(Jazyk)
+            Value("DELETE FROM PERIODY_Uzamceni WHERE Rok=2002 AND Mesic=3")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The voucher interface as MapClasses hands it in, the user's setting that opens windows inside
     ''' the main window and the language the start sets after login (the dialogs' texts are looked up
     ''' in it); gives the language before, which ZHlavnihoOkna sets back with the setting.
