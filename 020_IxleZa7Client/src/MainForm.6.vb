@@ -122,9 +122,9 @@ Partial Public Class MainForm
             Case "webpages" : System.Diagnostics.Process.Start("http://www.vendor.example")
             Case "ProgramUpdater"
                 Try
-                    ' The path is built from the current working directory, so the updater must be
-                    ' there. If the start fails, message 6 is shown.
-                    Process.Start(Directory.GetCurrentDirectory & "\ixleza_updater.exe", "/checknow")
+                    ' The updater is started from the program's folder. If the start fails, message 6
+                    ' is shown.
+                    Process.Start(My.Application.Info.DirectoryPath & "\ixleza_updater.exe", "/checknow")
                 Catch ex As Exception
                     Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(6), MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
                 End Try
