@@ -279,6 +279,7 @@ Partial Public Class MainForm
                 ' MdiChildren is a copy, so closing children inside the loop is allowed. Every
                 ' child must be an IForm for this loop to run. Children are compared by Name, so
                 ' any window named like the active one stays open too.
+                If Me.ActiveMdiChild Is Nothing Then Exit Select
                 For Each form As Ixleza.Controls.IForm In Me.MdiChildren
                     If form.Name <> Me.ActiveMdiChild.Name And form.Name <> "frmWelcome" Then form.Close()
                 Next
