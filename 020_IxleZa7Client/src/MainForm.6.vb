@@ -200,14 +200,17 @@ Partial Public Class MainForm
                 If Not AccessRightManager.OveritOpravneni(357) Then Exit Sub              'import SKUP do produktů
                 Dim f As New IxleZa.Produkty.Import_Skupiny_Aktualizace
                 f.ShowDialog()
+                f.Dispose()
             Case "ImportSkupiny"
                 If Not AccessRightManager.OveritOpravneni(357) Then Exit Sub              'import SKUP do produktů
                 Dim f As New IxleZa.Produkty.Import_Skupiny
                 f.ShowDialog()
+                f.Dispose()
             Case "Import_Identif"
                 If Not AccessRightManager.OveritOpravneni(357) Then Exit Sub              'import Identifikatoru do produktů
                 Dim f As New IxleZa.Produkty.Import_Identifikator
                 f.ShowDialog()
+                f.Dispose()
             Case "ImportOprava"
                 If Not AccessRightManager.OveritOpravneni(357) Then Exit Sub              'import dat z výroby zabudovaného produktu
                 Dim f As New IxleZa.Produkty.Import_OpravaProduktu
@@ -260,6 +263,7 @@ Partial Public Class MainForm
                 If Not AccessRightManager.OveritOpravneni(201) Then Exit Sub              'kurzovní listek
                 Dim f As New Core.FrmKurzovniListek()
                 f.ShowDialog()
+                f.Dispose()
             Case "SyncCentral"
                 Dim f As New IxleZa._7.SyncManager.frmSyncManager()
                 FormManager.Show(f, Me)
