@@ -289,6 +289,7 @@ Partial Public Class MainFormV9
                 If User.MaPokladnu Then
                     Dim formNavrat As New frmUhradaParagonu()
                     formNavrat.ShowDialog()
+                    formNavrat.Dispose()
                 Else
                     Ixleza.Controls.UI.MsgboxTranslated("Nemáte aktivní pokladnu. Nemůžete provádět úhradu paragonů.", MsgBoxStyle.Information, Nothing, "")
                     ' Exit Sub also skips the remaining blocks. That has no effect here, since no
@@ -321,14 +322,17 @@ Partial Public Class MainFormV9
                 ' Later ones go through FormManager with this window as owner, or through AddForm.
                 Dim Form As New Import_Skupiny_Aktualizace
                 Form.ShowDialog()
+                Form.Dispose()
             Case "ImportSkupiny"
                 If AccessRightManager.OveritOpravneni(357) = False Then Exit Sub
                 Dim Form As New Import_Skupiny
                 Form.ShowDialog()
+                Form.Dispose()
             Case "Import_Identif"
                 If AccessRightManager.OveritOpravneni(357) = False Then Exit Sub
                 Dim Form As New Import_Identifikator
                 Form.ShowDialog()
+                Form.Dispose()
             Case "ImportOprava"
                 If AccessRightManager.OveritOpravneni(357) = False Then Exit Sub
                 Dim Form As New Import_OpravaProduktu
