@@ -33,6 +33,7 @@ Partial Public Class MainFormV9
         Else
             IxlezaApplicationFramework.AppFramework.ActiveFramework.ExitApplication(False)
         End If
+        FrmNewLock.Dispose()
     End Sub
 
     Private Sub Refresh_Sklad()
