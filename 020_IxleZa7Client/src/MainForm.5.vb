@@ -191,6 +191,7 @@ Partial Public Class MainForm
             cmd.Parameters.AddWithValue("@IDParent", IDSklad)
 
             Dim dr As SqlDataReader = cmd.ExecuteReader
+            Try
             While dr.Read
                 If Not toolbarNavigation.Tools.Exists(CStr(dr("ID")) & "_SKL") Then
                     Dim t As New ButtonTool(CStr(dr("ID")) & "_SKL")
@@ -199,8 +200,10 @@ Partial Public Class MainForm
                 End If
                 Tool.Tools.AddTool(CStr(dr("ID")) & "_SKL")
             End While
+            Finally
             ' Zavření db objektů
             Database.Close(dr, cmd)
+            End Try
             ' Aplikovat ikonu a boldfont 
             For i = 0 To Tool.Tools.Count - 1
                 ' aplikuje pro všechny položky pri najetí arow
