@@ -88,6 +88,7 @@ Partial Public Class MainFormV9
             PopTool.Tools.Clear()
             Dim SqlCmd As New SqlClient.SqlCommand("SELECT ID,Number,Nazev from PROVOZOVNY_CIS_Strediska with (nolock)  order by Number", Core.NETCore.Database.Connection)
             Dim SqlRead As SqlClient.SqlDataReader = SqlCmd.ExecuteReader
+            Try
             While SqlRead.Read
                 ' Buttons are registered once in the toolbar's root collection and then added to
                 ' the popup by key, because a key can exist only once there. A button already
@@ -102,7 +103,9 @@ Partial Public Class MainFormV9
                 End If
                 PopTool.Tools.AddTool(CStr(SqlRead("ID")) & "_STR")
             End While
+            Finally
             Core.NETCore.Database.Close(SqlRead, SqlCmd)
+            End Try
             ' The count is zero only when the query returned no rows. A single "-1" placeholder
             ' entry then stands in for the list, and no entry is marked as current.
             If PopTool.Tools.Count = 0 Then
@@ -154,6 +157,7 @@ Partial Public Class MainFormV9
             Dim SqlCmd As New SqlClient.SqlCommand("SELECT     PROVOZOVNY_CIS_Sklady.ID,            PROVOZOVNY_CIS_Sklady.Number,            PROVOZOVNY_CIS_Sklady.Name as Nazev  FROM       (SELECT * from PROVOZOVNY_Strediska_Sklady with (nolock) WHERE ID_Stredisko=@IDStredisko) PROVOZOVNY_Strediska_Sklady            JOIN            PROVOZOVNY_CIS_Sklady with (nolock) ON PROVOZOVNY_CIS_Sklady.ID = PROVOZOVNY_Strediska_Sklady.ID_Sklad  WHERE      isnull(Archivace,0)=0 AND ID_Level=1 order by   Number ", Core.NETCore.Database.Connection)
             SqlCmd.Parameters.AddWithValue("@IDStredisko", Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko)
             Dim SqlRead As SqlClient.SqlDataReader = SqlCmd.ExecuteReader
+            Try
             While SqlRead.Read
                 If toolbarNavigation.Tools.Exists(CStr(SqlRead("ID")) & "_SKL") = False Then
                     button = New ButtonTool(CStr(SqlRead("ID")) & "_SKL")
@@ -165,7 +169,9 @@ Partial Public Class MainFormV9
                 ' level-2 sub-warehouses in the popup, in Number order.
                 NacistPodsklady(SqlRead("ID"), PopTool)
             End While
+            Finally
             Core.NETCore.Database.Close(SqlRead, SqlCmd)
+            End Try
             If PopTool.Tools.Count = 0 Then
                 If toolbarNavigation.Tools.Exists("-1_SKL") = False Then
                     button = New ButtonTool("-1_SKL")
@@ -212,6 +218,7 @@ Partial Public Class MainFormV9
             SqlCmd.Parameters.AddWithValue("@IDStredisko", Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko)
             SqlCmd.Parameters.AddWithValue("@IDSklad", IDSklad)
             Dim SqlRead As SqlClient.SqlDataReader = SqlCmd.ExecuteReader
+            Try
             While SqlRead.Read
                 If toolbarNavigation.Tools.Exists(CStr(SqlRead("ID")) & "_SKL") = False Then
                     button = New ButtonTool(CStr(SqlRead("ID")) & "_SKL")
@@ -220,7 +227,9 @@ Partial Public Class MainFormV9
                 End If
                 Tool.Tools.AddTool(CStr(SqlRead("ID")) & "_SKL")
             End While
+            Finally
             Core.NETCore.Database.Close(SqlRead, SqlCmd)
+            End Try
 
             ' Restyles every entry currently in the shared popup, not only the sub-warehouses just
             ' added. Load_Sklady restyles the whole list again once all rows are read.
