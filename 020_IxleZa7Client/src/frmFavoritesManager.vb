@@ -80,6 +80,7 @@ Public Class frmFavoritesManager
         If iForm.ShowDialog = Windows.Forms.DialogResult.OK Then
             LoadForm()
         End If
+        iForm.Dispose()
 
     End Sub
     Private Sub Delete()
