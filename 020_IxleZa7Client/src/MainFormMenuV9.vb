@@ -140,10 +140,10 @@ Public Class MainFormMenuV9
                         ' A match never shows an item the licence or the blocked modules hide.
                         If GetKeyVisibilityForCurrentUser(i.Key) Then
                             i.Visible = True
+                            g.Expanded = True
                         End If
                     Else
                         i.Visible = False
-                        g.Expanded = True
                     End If
                 End If
             Next
