@@ -126,12 +126,10 @@ Public Class ctlMenu
                         ' than being forced on.
                         If GetKeyVisibilityForCurrentUser(it.Key) Then
                             it.Visible = True
+                            g.Expanded = True
                         End If
                     Else
                         it.Visible = False
-                        ' A group is expanded only when at least one of its entries fails to
-                        ' match.
-                        g.Expanded = True
                     End If
                 End If
             Next
