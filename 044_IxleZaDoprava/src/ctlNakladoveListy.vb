@@ -227,7 +227,7 @@ Public Class ctlNakladoveListy
         e.Layout.Bands(0).Columns("Slozenka_Variabil").Header.Caption = Translator.LocalizedString("185") '"Variabilni symbol"
         e.Layout.Bands(0).Columns("Slozenka_Specificky").Header.Caption = Translator.LocalizedString("186") 'Specificky symbol"
 
-        e.Layout.Bands(0).Columns("Datum").Format = "dd.MM.yyyy hh:mm"
+        e.Layout.Bands(0).Columns("Datum").Format = "dd.MM.yyyy HH:mm"
         e.Layout.Bands(0).Columns("Cena_Zasilky").Format = "# ### ##0.00"
 
         e.Layout.Bands(0).Columns("Prilohy").Header.VisiblePosition = 1
