@@ -125,7 +125,7 @@ Public Class Synaptic_Eshop_Prehled_Poptavky
             Grd.DisplayLayout.Bands(0).Columns("Nazev_Polozky").Header.Caption = "Název"
             Grd.DisplayLayout.Bands(0).Columns("Mnozstvi").Header.Caption = "Poptávané MJ"
             'nastavime format datumu
-            Grd.DisplayLayout.Bands(0).Columns("Datum").Format = "dd.MM.yyyy hh:mm"
+            Grd.DisplayLayout.Bands(0).Columns("Datum").Format = "dd.MM.yyyy HH:mm"
             ' Shows whole numbers only, so 12.6 is displayed as 13.
             Grd.DisplayLayout.Bands(0).Columns("Mnozstvi").Format = "#0"
 
