@@ -55,13 +55,13 @@ Public Class frmObrazky
         ' gives 1.5, which rounds to 2 KB.
         Dim kb As Long = b / 1024
 
-        ' The thresholds compare against 1000, but each step divides by 1024, so 1500 KB shows as
-        ' "1.46 MB" and 2 000 000 KB as "1.91 GB".
-        If kb <= 1000 Then
+        ' The thresholds match the divisions by 1024, so MB and GB never show below one: 1500 KB
+        ' shows as "1.46 MB" and 2 000 000 KB as "1.91 GB".
+        If kb < 1024 Then
             Return Format(kb, "#0") & " KB"
-        ElseIf kb > 1000 And kb <= 1000000 Then
+        ElseIf kb >= 1024 And kb < 1024 * 1024 Then
             Return Format(kb / 1024, "#0.00") & " MB"
-        ElseIf kb > 1000000 Then
+        ElseIf kb >= 1024 * 1024 Then
             Return Format(kb / 1024 / 1024, "#0.00") & " GB"
         End If
 
