@@ -128,6 +128,18 @@ Public Class MainFormTests
         Assert.False(Core.Settings.User.UserInterface.TerminalModeON(1))
     End Sub
 
+    <Fact>
+    Public Sub MinimizeAfterMaximizingTwiceShowsTheMenuAgain()
+        Dim Menu = Find(Of Control)(MainWindow, "MainFormMenu1")
+        If Not Menu.Visible Then Find(Of Infragistics.Win.Misc.UltraButton)(Find(Of Control)(MainWindow, "MainFormMenuPanel1"), "UltraButton3").PerformClick()
+        Assert.True(Menu.Visible)
+        Find(Of Ixleza.Controls.IStandardButton)(MainWindow, "btnMaxWokplace").PerformClick()
+        Find(Of Ixleza.Controls.IStandardButton)(MainWindow, "btnMaxWokplace").PerformClick()
+        Find(Of Ixleza.Controls.IStandardButton)(MainWindow, "btnMinimizeWokplace").PerformClick()
+        Assert.True(Menu.Visible)
+        Assert.True(Core.NETCore.Users.PersonalSettings.Setting.InterfaceMenuVisible)
+    End Sub
+
     ''' <summary>The tool's click as the toolbar raises it (the stand-in's ToolClick).</summary>
     Friend Shared Sub ClickTool(Key As String)
         Dim Bar = CType(GetType(MainForm).GetProperty("toolbarNavigation", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(MainWindow), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
