@@ -106,8 +106,12 @@ Public Class InterniDokladyTests
             Dim Uprava = Application.OpenForms.OfType(Of FrmInterniDoklad).Last
             Assert.Equal(1500.0, CDbl(Find(Of Ixleza.Controls.INumericEditor)(Uprava, "nm_Castka").Value))
             Find(Of Ixleza.Controls.INumericEditor)(Uprava, "nm_Castka").Value = 1750
+            ' The constant and specific symbols are kept as typed, leading zeros included.
+            Find(Of Control)(Uprava, "TxtKonstSymbol").Text = "0308"
+            Find(Of Control)(Uprava, "TxtSpecSymbol").Text = "00123"
             Find(Of Button)(Uprava, "BtnOK").PerformClick()
             Assert.Equal(1750.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", Prvni)))
+            Assert.Equal("0308/00123", Value("SELECT KonstantniSymbol + '/' + SpecifickySymbol FROM DOKLADY WHERE ID=@ID", Prvni) & "")
         End Using
     End Sub
 
