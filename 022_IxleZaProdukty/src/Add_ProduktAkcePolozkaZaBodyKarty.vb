@@ -66,6 +66,7 @@ Public Class Add_ProduktAkcePolozkaZaBodyKarty
             cmdx.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Me.DialogResult = Windows.Forms.DialogResult.None
         Finally
             NETCore.Database.Close(cmdx)
         End Try
@@ -102,6 +103,7 @@ Public Class Add_ProduktAkcePolozkaZaBodyKarty
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
+                    If Me.DialogResult = Windows.Forms.DialogResult.None Then e.Cancel = True
                 Else
                     ' Resetting to None and cancelling the close keeps the dialog open, so a later
                     ' close is not taken as OK.
