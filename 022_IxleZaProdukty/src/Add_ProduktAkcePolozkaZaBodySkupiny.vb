@@ -73,7 +73,7 @@ Partial Public Class Add_ProduktAkcePolozkaZaBodySkupiny
                                            "WHERE      ID=@ID", Core.NETCore.Database.Connection)
             CMD_Save.Parameters.AddWithValue("@ID_Akce", iIDAkce)
             ' Both combos need a selection; otherwise the exception goes to HandleErr, nothing is
-            ' saved, and the dialog still closes.
+            ' saved, and the dialog stays open.
             CMD_Save.Parameters.AddWithValue("@ID_PSkupina", Me.CboSkupina.SelectedItem.DataValue)
             CMD_Save.Parameters.AddWithValue("@ID_PPodskupina", Me.CboPodskupina.SelectedItem.DataValue)
             CMD_Save.Parameters.AddWithValue("@Koeficient", Core.NETCore.Database.cSysnum(CStr(nm_Body.Value)))
@@ -85,6 +85,7 @@ Partial Public Class Add_ProduktAkcePolozkaZaBodySkupiny
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
+            Me.DialogResult = System.Windows.Forms.DialogResult.None
         End Try
     End Sub
 
@@ -115,6 +116,7 @@ Partial Public Class Add_ProduktAkcePolozkaZaBodySkupiny
                 'Set Validate
                 If Me.ValidateForm() Then
                     Ulozit()
+                    If Me.DialogResult = System.Windows.Forms.DialogResult.None Then e.Cancel = True
 
                 Else
                     ' Resetting DialogResult together with e.Cancel keeps the dialog open for
