@@ -20,12 +20,13 @@ Public Class Add_ProduktAkcePolozka
     End Sub
 
     Public Sub Nacist()
+        Dim rdr As SqlDataReader = Nothing
         Try
             ' Cleared first so that the label stays empty when no row matches ID.
             lblClosedInfo.Text = ""
             lblMena1.Text = WorldRegions.Currency.Currency.Zkratka
             Dim cmd As New SqlCommand("SELECT * from SKLAD_Produkty_Akce_Polozky WHERE ID=" & iID, Connection)
-            Dim rdr As SqlDataReader = cmd.ExecuteReader()
+            rdr = cmd.ExecuteReader()
             If rdr.Read Then
                 ' A null ID_Produkt becomes 0 through Val, which ValidateForm then rejects.
                 Me.CtlProductGroup1.IDSkupina = Val(rdr.Item("ID_Produkt") & "")
@@ -42,6 +43,7 @@ Public Class Add_ProduktAkcePolozka
             Database.Close(rdr, cmd)
             SetTlacitka()
         Catch ex As Exception
+            If rdr IsNot Nothing AndAlso Not rdr.IsClosed Then rdr.Close()
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
