@@ -29,9 +29,10 @@ Partial Public Class Add_ProduktAkcePolozkaZaBodySkupiny
     End Sub
 
     Public Sub Nacist()
+        Dim DR_LoadData As SqlDataReader = Nothing
         Try
             Dim CMD_LoadData As New SqlCommand("SELECT * from SKLAD_Produkty_Akce_PolozkyZaBody WHERE ID=" & iID, Core.NETCore.Database.Connection)
-            Dim DR_LoadData As SqlDataReader = CMD_LoadData.ExecuteReader()
+            DR_LoadData = CMD_LoadData.ExecuteReader()
             If DR_LoadData.Read() Then
 
                 ' Subgroups are filled before groups, with the group looked up from the saved
@@ -54,6 +55,7 @@ Partial Public Class Add_ProduktAkcePolozkaZaBodySkupiny
             End If
             Core.NETCore.Database.Close(DR_LoadData, CMD_LoadData)
         Catch ex As Exception
+            If DR_LoadData IsNot Nothing AndAlso Not DR_LoadData.IsClosed Then DR_LoadData.Close()
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
 
