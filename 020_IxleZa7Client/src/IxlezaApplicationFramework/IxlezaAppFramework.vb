@@ -48,9 +48,7 @@ Public Class IxlezaAppFramework
             DirectCast(Me.MainForm, Form).Close()
             DirectCast(Me.MainForm, Form).Dispose()
             Me.CloseOpendForms()
-            Events.UI.StopWatch()
-            Events.UI.LogOutUser()
-            Users.User.SaveLogOut()
+            Me.LogOut()
             Me.LogIn()
         End If
     End Sub
@@ -63,9 +61,7 @@ Public Class IxlezaAppFramework
         ' Starts a new instance from the fixed file name in the application folder. Kill ends this
         ' process at once, so no FormClosing handler or ApplicationExit logout runs; the logout
         ' is saved here first.
-        Events.UI.StopWatch()
-        Events.UI.LogOutUser()
-        Users.User.SaveLogOut()
+        Me.LogOut()
         Process.Start(My.Application.Info.DirectoryPath & "\IxleZa.7.Client.exe")
         Process.GetCurrentProcess.Kill()
     End Sub
@@ -136,11 +132,18 @@ Public Class IxlezaAppFramework
     ''' process.
     ''' </summary>
     Private Sub MainHeadForm_ApplicationExit()
-        Events.UI.StopWatch()
         CoreProperties.CoreInfo.State = Core.Enums.SystemState.AP_ENDING
+        Me.LogOut()
+        End
+    End Sub
+
+    ''' <summary>
+    ''' Stops the watcher, marks the user logged out and deletes this session's login record.
+    ''' </summary>
+    Private Sub LogOut()
+        Events.UI.StopWatch()
         Events.UI.LogOutUser()
         Users.User.SaveLogOut()
-        End
     End Sub
 
     Private Sub MainHeadForm_ApplicationError(ByVal Ex As System.Exception)
