@@ -5,6 +5,7 @@ Public Class Add_SkupinaEAN
     Inherits Ixleza.Controls.IForm
     Private iIDSkupina As Integer = -1
     Private iAddNewMode As Boolean = False
+    Private iUlozeno As Boolean = False
 
     ''' <summary>
     ''' ID is the SKLAD_Produkty_EAN row being edited; AddNewMode means that row already exists and
@@ -58,11 +59,13 @@ Public Class Add_SkupinaEAN
 
     Private Sub Ulozit()
         Dim cmd As New Core.IxlezaSQLCommand
+        iUlozeno = False
         Try
             ' Single quotes are doubled so the barcode stays inside the SQL string literal; the
             ' group is written together with the barcode.
             cmd.CommandText = "UPDATE SKLAD_Produkty_EAN SET ID_Skupina=" & iIDSkupina & ",BarCode ='" & Replace(Trim(txtBarCode.Text), "'", "''") & "' WHERE ID=" & ID
             cmd.ExecuteNonQuery()
+            iUlozeno = True
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
@@ -79,6 +82,7 @@ Public Class Add_SkupinaEAN
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         If Verify() Then
             Ulozit()
+            If Not iUlozeno Then Exit Sub
 
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
@@ -95,7 +99,7 @@ Public Class Add_SkupinaEAN
                 cmd.CommandText = "DELETE FROM SKLAD_Produkty_EAN WHERE ID=" & ID
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
-
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
             Finally
                 Core.NETCore.Database.Close(cmd)
             End Try
