@@ -324,7 +324,7 @@ Public Class Add_VazbaTecDoc
     End Sub
 
     ''' <summary>
-    ''' Runs only when the node has exactly one child. With none or several children it returns, so
+    ''' Runs only when the node's only child is the placeholder. With none or several children it returns, so
     ''' a node already filled with several children is not loaded again.
     ''' </summary>
     Private Sub LoadSubNodes(ByVal ParentNode As Infragistics.Win.UltraWinTree.UltraTreeNode)
@@ -335,6 +335,8 @@ Public Class Add_VazbaTecDoc
             If ParentNode.Nodes(0).DataKey = -2 Then
                 ' Vyhod prvni node
                 Call ParentNode.Nodes.Remove(ParentNode.Nodes(0))
+            Else
+                Exit Sub
             End If
 
             ' Projed items
@@ -379,7 +381,7 @@ Public Class Add_VazbaTecDoc
         Try
             If cboTypVozidla.SelectedItem Is Nothing Then Exit Sub
             ' The -1 prompt, and any selection made before FrmLoaded, goes to the Else branch.
-            ' That branch only sets which combos are enabled.
+            ' That branch clears the chosen type, disables OK and sets which combos are enabled.
             If cboTypVozidla.SelectedItem.DataValue > -1 And FrmLoaded Then
                 ' Povolit
                 cboVyrobceVozidla.Enabled = True
@@ -406,6 +408,9 @@ Public Class Add_VazbaTecDoc
                 cboVyrobceVozidla.Focus()
             Else
                 ' Zakazat
+                TecdocTypVozidla = -1
+                TecdocTypVozidlaText = ""
+                BtnOK.Enabled = False
                 cboTypVozidla.Enabled = True
                 cboVyrobceVozidla.Enabled = False
                 cboModelVozidla.Enabled = False
