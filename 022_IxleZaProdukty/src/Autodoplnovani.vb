@@ -257,8 +257,8 @@ Public Class Autodoplnovani
         ' threshold than the 6 used for vehicle filters.
         If intIDX >= 4 Then
             ' použil se kód, jako pomoc pro hledání názvu....jména jsou však pospolu ve sloupci Naz1 ()
+            pstrNeboKodNazev = Trim(Mid(strNazev, intIDX + 1)).ToUpper
             strNazev = Left(strNazev, intIDX)
-            pstrNeboKodNazev = Trim(Mid(pstrNeboKodNazev, intIDX + 1)).ToUpper
         End If
         ' pokud je to číslo, tak se nic nevyhledává - prohází se sloupec se jménem na kód a necháváme Naz1 prázdný
         If Not Core.NF.VariantTools.IsInteger(pstrNeboKodNazev) Then
