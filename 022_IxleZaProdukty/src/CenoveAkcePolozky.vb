@@ -49,10 +49,9 @@ Public Class CenoveAkcePolozky
         Me.iIDMenaZakladni = NETCore.WorldRegions.Currency.Currency.ID
         Me.iIDMenaCizi = Me.iIDMenaZakladni
 
-        ' The grid loads with the rate and caption current at this point. NacistMeny then sets a
-        ' new rate and caption but does not reload the grid.
-        Me.Nacist()
+        ' NacistMeny sets the rate and caption first, so the grid loads with the current ones.
         Me.NacistMeny()
+        Me.Nacist()
     End Sub
     Private Sub NacistMeny()
         Dim cmd As New SqlCommand
@@ -338,8 +337,9 @@ Public Class CenoveAkcePolozky
                     Call Me.Nacist()
 
             End Select
-        Catch
-
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Me.Nacist()
         End Try
 
     End Sub
