@@ -148,17 +148,19 @@ Public Class CenoveAkcePolozkyZaBodyKarty
         Try
             Select Case e.Tool.Key
                 Case "Edit"
-                    Dim Chg_Add_ProduktAkcePolozkaZaBody As New Add_ProduktAkcePolozkaZaBodyKarty(Me.Grd.Selected.Rows(0).Cells("ID").Value, Me.iIDAkce, False)
+                    Using Chg_Add_ProduktAkcePolozkaZaBody As New Add_ProduktAkcePolozkaZaBodyKarty(Me.Grd.Selected.Rows(0).Cells("ID").Value, Me.iIDAkce, False)
                     If Chg_Add_ProduktAkcePolozkaZaBody.ShowDialog = Windows.Forms.DialogResult.OK Then
                         Nacist()
                     End If
+                    End Using
                 Case "Add"
                     ' A new ID is taken before the dialog opens. The list is reloaded only when
                     ' the dialog returns OK.
-                    Dim Add_Add_ProduktAkcePolozkaZaBody As New Add_ProduktAkcePolozkaZaBodyKarty(NewID("SKLAD_Produkty_Akce_PolozkyZaBody"), Me.iIDAkce, True)
+                    Using Add_Add_ProduktAkcePolozkaZaBody As New Add_ProduktAkcePolozkaZaBodyKarty(NewID("SKLAD_Produkty_Akce_PolozkyZaBody"), Me.iIDAkce, True)
                     If Add_Add_ProduktAkcePolozkaZaBody.ShowDialog = Windows.Forms.DialogResult.OK Then
                         Nacist()
                     End If
+                    End Using
                 Case "Delete"
                     If MsgboxTranslated(LocalizedString(822), MsgBoxStyle.OkCancel Or MsgBoxStyle.Exclamation, Nothing, "") = MsgBoxResult.Ok Then
                         Dim Qry As New Core.IxlezaSQLCommand
@@ -187,23 +189,26 @@ Public Class CenoveAkcePolozkyZaBodyKarty
                     Core.NETCore.Exporting.DataExporter.ExportGrid(Grd)
                 Case "Import"
 
-                    Dim Add_Add_ProduktAkcePolozkaZaBody As New CenoveAkceImport(Me.iIDAkce)
+                    Using Add_Add_ProduktAkcePolozkaZaBody As New CenoveAkceImport(Me.iIDAkce)
                     Add_Add_ProduktAkcePolozkaZaBody.ShowDialog()
+                    End Using
                     ' Reloads whatever the import dialog returns, since it has no result check.
                     Nacist()
 
                 Case Else
             End Select
-        Catch
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
     Private Sub Grd_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grd.DoubleClick
         Try
-            Dim Chg_Add_ProduktAkcePolozkaZaBody As New Add_ProduktAkcePolozkaZaBodyKarty(Me.Grd.Selected.Rows(0).Cells("ID").Value, Me.iIDAkce, False)
+            Using Chg_Add_ProduktAkcePolozkaZaBody As New Add_ProduktAkcePolozkaZaBodyKarty(Me.Grd.Selected.Rows(0).Cells("ID").Value, Me.iIDAkce, False)
             If Chg_Add_ProduktAkcePolozkaZaBody.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Nacist()
             End If
+            End Using
         Catch
         End Try
     End Sub
