@@ -219,8 +219,8 @@ Public Class CenoveAkcePolozkyZaBodySkupiny
                 Nacist()
             End If
 
-        Catch
-
+        Catch ex As Exception
+            HandleErr(ex, GetCurrentMethod)
         End Try
 
     End Sub
