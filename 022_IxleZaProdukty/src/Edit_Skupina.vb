@@ -237,11 +237,16 @@ Partial Class Edit_Skupina
 
     Private Sub nm_Pultova_Cena_EditorButtonClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles nm_Pultova_Cena.EditorButtonClick
         If e.Button.Key = "Set" Then
-            ' The suggestions are written through Core, and Nacist reloads them. Loaded is True at
-            ' this point, so the reloaded values pass through Prepocet with this editor active.
+            ' The suggestions are written through Core, and Nacist reloads them. Loaded is set to
+            ' False during the reload, so the reloaded values do not pass through Prepocet.
             Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutPultovouCenuProduktu(Me.iIDProdukt, 1, Me.iIDArea)
             Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutCenyProduktu(Me.iIDProdukt, Me.iIDArea)
-            Call Me.Nacist()
+            Me.Loaded = False
+            Try
+                Call Me.Nacist()
+            Finally
+                Me.Loaded = True
+            End Try
         End If
     End Sub
 
