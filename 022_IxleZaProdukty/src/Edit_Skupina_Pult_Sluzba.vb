@@ -58,7 +58,7 @@ Public Class Edit_Skupina_Pult_Sluzba
         Try
             ' Only the counter price is visible. The other fields are hidden and read-only, and
             ' any error in this chain is swallowed, so they keep their earlier values.
-            nm_NakupniCena.Value = nm_Pultova_Cena.Value - (100 / nm_Pultova_Cena.Value * nm_Rabat_Procenta.Value)
+            nm_NakupniCena.Value = nm_Pultova_Cena.Value - (nm_Pultova_Cena.Value / 100 * nm_Rabat_Procenta.Value)
             nm_MarzeCastka.Value = nm_Pultova_Cena.Value - nm_NakupniCena.Value
             nm_Marze_Procenta.Value = (100 / nm_NakupniCena.Value * nm_MarzeCastka.Value)
             nm_Rabat_Procenta.Value = (100 / nm_Pultova_Cena.Value * nm_MarzeCastka.Value)
