@@ -44,6 +44,8 @@ Public Class Edit_Skupina_Sluzba
 
         rs = Nothing
 
+        nm_Rabat_Procenta_ValueChanged(Me.nm_Rabat_Procenta, System.EventArgs.Empty)
+
         Set_Tlacitka()
     End Sub
 
