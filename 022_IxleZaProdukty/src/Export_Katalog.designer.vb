@@ -280,6 +280,7 @@ Partial Class Export_Katalog
         Me.UltraGroupBox4.Name = "UltraGroupBox4"
         Me.UltraGroupBox4.Size = New System.Drawing.Size(434, 57)
         Me.UltraGroupBox4.TabIndex = 38
+        Me.UltraGroupBox4.Visible = False
         Me.UltraGroupBox4.Text = "Soubor"
         '
         'UltraTextEditor1
