@@ -153,6 +153,7 @@ Public Class Export_Obrazky
                             ' before it is added again.
                             .Parameters.Clear()
                             .Parameters.AddWithValue("@ID", id)
+                            If rs IsNot Nothing AndAlso Not rs.IsClosed Then rs.Close()
                             rs = .ExecuteReader
                             If rs.Read Then
                                 Dim Image As BinaryImagesProducts.ImageInfo = BinaryImagesProducts.Image(rs("ID"))
