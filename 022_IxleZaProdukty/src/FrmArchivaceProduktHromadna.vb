@@ -283,6 +283,11 @@ Public Class FrmArchivaceProduktHromadna
     ''' This runs once the loop ends, even if some products failed.
     ''' </summary>
     Private Sub bgWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgWorker.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            Ixleza.Controls.UI.MsgboxTranslated("Chyba v : " & System.Reflection.MethodInfo.GetCurrentMethod.ToString & " " & e.Error.ToString, MsgBoxStyle.Exclamation, Nothing, "")
+            BtnStorno.Enabled = True
+            Exit Sub
+        End If
         Status = StavArchivace.Dokonceno
         setTlacitka()
     End Sub
