@@ -103,6 +103,10 @@ Public Class FrmNahradyPrehled
         End If
     End Sub
 
+    Private Sub IxleZaGrid1_AfterSelectChange(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.AfterSelectChangeEventArgs) Handles IxleZaGrid1.AfterSelectChange
+        SetTlacitka()
+    End Sub
+
     Private Sub Delete()
         Dim i As Integer = 0
         ' Each selected row gets its own DELETE; an error is handled inside DeleteNahrada, so the
@@ -131,7 +135,7 @@ Public Class FrmNahradyPrehled
 
 
     Private Sub Grd_OnAsyncLoadEnd() Handles IxleZaGrid1.OnAsyncLoadEnd
-        ' Delete is enabled only if rows are selected when loading ends.
+        ' Sets the Delete state for the rows selected when loading ends.
         SetTlacitka()
         '//Odemknutí Toolbar
         UltraToolbarsManager1.Enabled = True
