@@ -158,8 +158,8 @@ Partial Class FrmNavrhar
         Me.nmCisloOd.BorderStyle = Infragistics.Win.UIElementBorderStyle.InsetSoft
         Me.nmCisloOd.FormatString = "0"
         Me.nmCisloOd.Location = New System.Drawing.Point(210, 94)
-        Me.nmCisloOd.MaskInput = "nnn"
-        Me.nmCisloOd.MaxValue = New Decimal(New Integer() {15, 0, 0, 0})
+        Me.nmCisloOd.MaskInput = "nnnnnnn"
+        Me.nmCisloOd.MaxValue = New Decimal(New Integer() {10000000, 0, 0, 0})
         Me.nmCisloOd.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.nmCisloOd.Name = "nmCisloOd"
         Me.nmCisloOd.PromptChar = " "c
