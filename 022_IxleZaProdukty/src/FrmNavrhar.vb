@@ -41,13 +41,15 @@ Public Class FrmNavrhar
             Dim rs As New ADODB.Recordset
             ' Apostrophes are doubled so a prefix containing one still forms a valid string
             ' literal.
-            rs.Open("SELECT * from SKLAD_Produkty where Kod_Zbozi like '" & Replace(Trim(Cislo), "'", "''") & "' ", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+            rs.Open("SELECT * from SKLAD_Produkty where Kod_Zbozi = '" & Replace(Trim(Cislo), "'", "''") & "' ", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If rs.EOF = False Then
                 'Je v seznamu
                 TestExist = True
             Else
                 TestExist = False
             End If
+            rs.Close()
+            rs = Nothing
         Catch
             ' If the lookup fails, the number counts as existing, so it is skipped rather than
             ' reserved.
