@@ -38,6 +38,7 @@ Public Class FrmNoveCislo
         Dim Item As ListViewItem
         Dim Rec As ADODB.Recordset
         Rec = New ADODB.Recordset
+        ListView1.Items.Clear()
         ' Only goods suppliers with a non-blank abbreviation are listed, ordered by name.
         Rec.Open("SELECT v_KONTAKTY_Nazev.* FROM   v_KONTAKTY_Nazev        JOIN        SYSTEM_Kontakty ON v_KONTAKTY_Nazev.ID=SYSTEM_Kontakty.ID WHERE  SYSTEM_Kontakty.JeDodavatel_Zbozi=1 and LTRIM(RTRIM(isnull(v_KONTAKTY_Nazev.Dodavatel_Zkratka,''))) <> '' ORDER BY v_KONTAKTY_Nazev.Nazev ", mdCurrent.ADO, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         Do While Rec.EOF = False
@@ -90,13 +91,19 @@ Public Class FrmNoveCislo
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             Try
                 'zalozit Skupinu
-                Cislo = Core.NETCore.Produkty.Skupina.Create(Me.Cislo, Me.CisloTecDoc, Me.Znacka, Me.IDNazev, "")
+                If NewID > 0 Then
+                    Cislo = NewID
+                Else
+                    Cislo = Core.NETCore.Produkty.Skupina.Create(Me.Cislo, Me.CisloTecDoc, Me.Znacka, Me.IDNazev, "")
+                End If
                 If Cislo > 0 Then
+                    NewID = Cislo
                     'zalozit produkt dodavatele
                     For i = 0 To Me.ListView1.CheckedItems.Count - 1
                         With Me.ListView1
-                            ' Tag holds the supplier contact ID set in NacistDodavatele; rows
-                            ' without a positive ID are skipped.
+                            ' Tag holds the supplier contact ID set in NacistDodavatele, and 0
+                            ' once that supplier is written below; rows without a positive ID
+                            ' are skipped.
                             j = Val(.CheckedItems(i).Tag & "")
                             If j > 0 Then
                                 ' The supplier product ID keys the purchase price and the counter
@@ -115,6 +122,7 @@ Public Class FrmNoveCislo
                                     Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutPultovouCenuProduktu(ProduktID, 1, Val(Zzaloha(k)))
                                     Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutCenyProduktu(ProduktID, Val(Zzaloha(k)))
                                 Next
+                                .CheckedItems(i).Tag = 0
                             End If
                         End With
                     Next
@@ -122,7 +130,7 @@ Public Class FrmNoveCislo
                 If ChkOtevrit.Checked = True Then Core.NETCore.Produkty.Skupina.GetNew.Open(Cislo)
             Catch ex As Exception
                 ' Cancelling the close keeps the wizard open after the error is reported; pressing
-                ' Dokončit again runs Skupina.Create again.
+                ' Dokončit again reuses the group already created and skips suppliers already written.
                 e.Cancel = True
                 Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
             End Try
@@ -242,13 +250,13 @@ Public Class FrmNoveCislo
         ' followed by tab 4.
         Select Case CurrentStep
             Case 0
-                tbWizard.Tabs(1).Selected = True
                 If Trim(txtTecDocBrand.Text).Length = 0 Then
                     MsgboxTranslated(LocalizedString(885), MsgBoxStyle.Information, Nothing, "")
                     txtTecDocBrand.SelectAll()
                     txtTecDocBrand.Focus()
                     Exit Sub
                 Else
+                    tbWizard.Tabs(1).Selected = True
                     Me.Znacka = txtTecDocBrand.Text
                 End If
             Case 1
