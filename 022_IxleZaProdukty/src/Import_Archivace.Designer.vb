@@ -208,7 +208,7 @@ Partial Class Import_Archivace
         Me.UltraLabel1.Name = "UltraLabel1"
         Me.UltraLabel1.Size = New System.Drawing.Size(161, 19)
         Me.UltraLabel1.TabIndex = 344
-        Me.UltraLabel1.Tag = "<LS154#>"
+        Me.UltraLabel1.Tag = "<LS:154#>"
         Me.UltraLabel1.Text = "Číslo skupiny :"
         '
         'cbo_Skupina
