@@ -54,6 +54,7 @@ Public Class Import_Archivace
             Dim Counter As Integer = 0
             Me.CtlDataSource1.Reopen()
             Dim IDSkupina As Integer
+            Try
             While CtlDataSource1.Data.Read
                 ' Stop is only seen here because SetProgress pumps messages with DoEvents on this
                 ' same thread; after a stop the file is still closed and the session ended below.
@@ -89,8 +90,10 @@ Public Class Import_Archivace
                 Me.SetProgress(Me.CtlDataSource1.DataRowsCount, Counter, "Probíhá nastavení položky " & Counter & " z " & CtlDataSource1.DataRowsCount & "...")
                 Counter = Counter + 1
             End While
+            Finally
             Me.CtlDataSource1.Close()
             NETCore.Import.ImportSessions.EndSession(IDImportSession, "")
+            End Try
             Started = False
             Stopped = False
 
@@ -98,6 +101,10 @@ Public Class Import_Archivace
             Application.DoEvents()
             SetTlacitka()
         Catch ex As Exception
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
