@@ -38,6 +38,7 @@ Public Class Import_CaroveKody
 
     'odpaličce importu
     Private Sub Start()
+        Started = True
         SetTlacitka()
         StartTHR()
     End Sub
@@ -65,6 +66,7 @@ Public Class Import_CaroveKody
                     If Stopped Then
                         Stopped = False
                         Started = False
+                        CtlDataSource1.Close()
                         GoTo KonecImportu
                     End If
 
@@ -99,6 +101,12 @@ KonecImportu:
                 SetTlacitka()
             Catch ex As Exception
                 Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
+                Started = False
+                Stopped = False
+                SetProgress()
+                SetTlacitka()
+                CtlDataSource1.Close()
+                If intImportID > 0 Then Core.NETCore.Import.ImportSessions.EndSession(intImportID, "")
             End Try
         Finally
             Core.NETCore.Database.Close(cmd)
