@@ -47,7 +47,7 @@ Public Class Import_CelniKody
             cboSkupina.Items.Add(col, col)
             cboSkupina.SelectedIndex = 0
             cboPodskupina.Items.Add(col, col)
-            cboCelniKod.SelectedIndex = 0
+            cboPodskupina.SelectedIndex = 0
             cboCelniKod.Items.Add(col, col)
             cboCelniKod.SelectedIndex = 0
         Next
