@@ -112,7 +112,7 @@ Public Class Import_CelniSkupiny
             Dim CelniKod As String = "", Vaha As Double = -1, ZemePuvodu As String = "", i As Integer = 1
             Dim IDDodavatel As Integer
             'zjistit dodavatele
-            IDDodavatel = IIf(chkDodavatel.Checked, cboDodavatel.SelectedItem.DataValue, -1)
+            IDDodavatel = If(chkDodavatel.Checked, cboDodavatel.SelectedItem.DataValue, -1)
 
             'Zpracování dat zdroje
             While CtlDataSource1.Data.Read
@@ -155,9 +155,13 @@ Public Class Import_CelniSkupiny
                     ' The three Boolean flags are passed into String and Double parameters. VB
                     ' turns True into "True" and -1, and False into "False" and 0. UpdateStatInfo
                     ' relies on exactly these values.
+                    Try
                     UpdateStatInfo(IDSkupina, chkPrepisovatJenPrazdne.Checked, vlozitCelniKod, vlozitVahu, vlozitZemiPuvodu, CelniKod, Vaha, ZemePuvodu, IDDodavatel)
                     'Usleduj 
                     UspesneImporty.Add(Row)
+                    Catch
+                        ChybneImporty.Add(Row)
+                    End Try
                 Else
                     ChybneImporty.Add(Row)
                 End If
@@ -169,6 +173,7 @@ Public Class Import_CelniSkupiny
             Exit Sub
         Catch ex As Exception
             Ixleza.Controls.UI.MsgboxTranslated("Chyba v : " & System.Reflection.MethodBase.GetCurrentMethod().ToString & " " & ex.ToString, MsgBoxStyle.Exclamation, Nothing, "")
+            e.Cancel = True
         End Try
 
     End Sub
@@ -227,11 +232,12 @@ Public Class Import_CelniSkupiny
                 End If
             End If
 
-            ' A failure here is handled inside this method. The caller still counts the row as
-            ' successful, and an UPDATE that matches no rows counts the same way.
+            ' A failure here is reported and passed on, so the caller counts the row as failed.
+            ' An UPDATE that matches no rows still counts as successful.
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Throw
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
@@ -247,6 +253,7 @@ Public Class Import_CelniSkupiny
     Private Sub bg_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bg.RunWorkerCompleted
         Finished = True
         SetTlacitka()
+        If e.Cancelled OrElse e.Error IsNot Nothing Then Exit Sub
 
         Dim SkupinaResult As New Import_CelniSkupinyResult(CtlDataSource1.File, UspesneImporty, IgnorovaneImporty, ChybneImporty)
         Core.NETCore.UserInterface.FormManager.Show(SkupinaResult, Me)
