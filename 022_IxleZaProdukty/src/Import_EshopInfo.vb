@@ -117,8 +117,8 @@ Public Class Import_EshopInfo
     ''' and after the loop.
     ''' </summary>
     Private Sub StartTHR()
+        Dim IDImport As Integer
         Try
-            Dim IDImport As Integer
             IDImport = Core.NETCore.Import.ImportSessions.CreateSession("Import doplňkových informací", "", CtlDataSource1.File)
 
             Dim cisloSkupinyItemValue As String = ""
@@ -308,6 +308,16 @@ mExit:
             SetTlacitka()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Try
+                CtlDataSource1.Close()
+                Core.NETCore.Import.ImportSessions.EndSession(IDImport, "")
+            Catch ex2 As Exception
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex2, System.Reflection.MethodBase.GetCurrentMethod())
+            End Try
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         End Try
     End Sub
 
@@ -319,7 +329,7 @@ mExit:
         ' above 0.
         Dim sqlComm As New SqlCommand
         Try
-            sqlComm.CommandText = "IF NOT EXISTS (SELECT ID FROM SKLAD_Produkty_EshopStructure WHERE Nazev Like @Nazev AND ID_Parent=" & IDParent & ") BEGIN " & _
+            sqlComm.CommandText = "IF NOT EXISTS (SELECT ID FROM SKLAD_Produkty_EshopStructure WHERE Nazev = @Nazev AND ID_Parent=" & IDParent & ") BEGIN " & _
                                     "  INSERT INTO " & _
                                    "       SKLAD_Produkty_EshopStructure " & _
                                    "                           ( " & _
@@ -344,7 +354,7 @@ mExit:
                                    "                          1, " & _
                                    "                          0" & _
                                    "                          END " & _
-                                   "SELECT ID FROM SKLAD_Produkty_EshopStructure where Nazev Like @Nazev" & _
+                                   "SELECT ID FROM SKLAD_Produkty_EshopStructure where Nazev = @Nazev" & _
                                    "  AND ID_Parent=" & IDParent & _
                                    " "
             sqlComm.Parameters.AddWithValue("@Nazev", Trim(Name))
