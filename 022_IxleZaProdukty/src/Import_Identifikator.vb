@@ -57,6 +57,7 @@ Public Class Import_Identifikator
             Dim IdentC As String = ""
             Dim Vyrobce As String = ""
             Dim I2 As Integer = 0
+            Try
             CtlDataSource1.Reopen()
             While CtlDataSource1.Data.Read
                 If Stopped Then
@@ -106,18 +107,21 @@ Public Class Import_Identifikator
                 SetProgress(CtlDataSource1.DataRowsCount, I2, "Probíhá import položky " & I2 & " z " & CtlDataSource1.DataRowsCount & "...")
                 I2 += 1
             End While
-            ' This is reached both at the end of the data and after a stop, so the session is
-            ' ended either way.
+            Finally
+            ' This is reached at the end of the data, after a stop and after an error, so the
+            ' session is ended either way.
             CtlDataSource1.Close()
             Core.NETCore.Import.ImportSessions.EndSession(I10, "")
+            End Try
+
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        Finally
             Started = False
             Stopped = False
             SetProgress()
             Application.DoEvents()
             SetTlacitka()
-
-        Catch ex As Exception
-            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 #End Region
