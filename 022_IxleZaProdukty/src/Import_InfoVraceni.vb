@@ -144,6 +144,14 @@ Public Class Import_InfoVraceni
 
             Catch ex As Exception
                 Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+                Started = False
+                Stopped = False
+                SetProgress()
+                SetTlacitka()
+                CtlDataSource1.Close()
+                If ids > 0 Then
+                    Core.NETCore.Import.ImportSessions.EndSession(ids, "")
+                End If
             End Try
 
         Finally
