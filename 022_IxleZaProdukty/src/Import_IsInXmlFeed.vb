@@ -50,10 +50,12 @@ Public Class Import_IsInXmlFeed
 
         Dim Cmd As New System.Data.SqlClient.SqlCommand
         Cmd.Connection = Core.NETCore.Database.Connection
+        Dim ImportID As Integer = 0
+        Dim Reopened As Boolean = False
 
         Try
 
-            Dim ImportID As Integer = Core.NETCore.Import.ImportSessions.CreateSession("Import příznaku zařazení do Xml feedu.", "", CtlDataSource1.File)
+            ImportID = Core.NETCore.Import.ImportSessions.CreateSession("Import příznaku zařazení do Xml feedu.", "", CtlDataSource1.File)
             Dim TempCislaSkupin As String = ""
             Dim TempVyrobce As String = ""
             Dim TempIsInXmlFeed As String = ""
@@ -61,6 +63,7 @@ Public Class Import_IsInXmlFeed
             Dim PomID As Integer
             Dim i As Int32 = 0
             CtlDataSource1.Reopen()
+            Reopened = True
 
             While CtlDataSource1.Data.Read
 
@@ -96,6 +99,7 @@ Public Class Import_IsInXmlFeed
             End While
 
             CtlDataSource1.Close()
+            Reopened = False
 
             Core.NETCore.Import.ImportSessions.EndSession(ImportID, "")
 
@@ -106,6 +110,16 @@ Public Class Import_IsInXmlFeed
             SetTlacitka()
 
         Catch ex As Exception
+
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
+
+            If Reopened Then
+                CtlDataSource1.Close()
+                Core.NETCore.Import.ImportSessions.EndSession(ImportID, "")
+            End If
 
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
