@@ -52,7 +52,7 @@ Public Class Import_NCProduktu
             Exit Sub
         End If
 
-        If optPodleZkratky.Checked AndAlso cboZkratkaDodavatele Is Nothing Then
+        If optPodleZkratky.Checked AndAlso cboZkratkaDodavatele.SelectedItem Is Nothing Then
             Ixleza.Controls.UI.MsgboxTranslated("Není vybrána zkratka dodavatela.", MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
@@ -103,6 +103,7 @@ Public Class Import_NCProduktu
             ' The loop reads Data forward only and closes it at the end, so every run has to
             ' reopen the source.
             CtlDataSource1.Reopen()
+            Try
             While CtlDataSource1.Data.Read
 
                 ' A Stop click is handled during DoEvents and only takes effect before the next
@@ -167,10 +168,12 @@ Public Class Import_NCProduktu
                 ' from 0 to 99 of 100.
                 Cnt_All += 1
             End While
-            CtlDataSource1.Close()
+            Finally
+                CtlDataSource1.Close()
 
-            ' konec
-            Call Core.NETCore.Import.ImportSessions.EndSession(idImport, "")
+                ' konec
+                Call Core.NETCore.Import.ImportSessions.EndSession(idImport, "")
+            End Try
             Started = False
             Stopped = False
             Call SetProgress()
@@ -179,6 +182,10 @@ Public Class Import_NCProduktu
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Started = False
+            Stopped = False
+            Call SetProgress()
+            Call SetTlacitka()
         End Try
     End Sub
 
