@@ -128,13 +128,16 @@ Public Class Import_NastaveniExportu
         Dim i As Integer
         Dim CisloSkupiny As String
         Dim Vyrobce As String
+        Dim ImportSessionID As Integer
+        Dim SessionCreated As Boolean = False
 
 
         Try
 
             Dim IDSkupina As Integer
 
-            Dim ImportSessionID As Integer = Core.NETCore.Import.ImportSessions.CreateSession("Import doplňkových informací", "", CtlDataSource1.File)
+            ImportSessionID = Core.NETCore.Import.ImportSessions.CreateSession("Import doplňkových informací", "", CtlDataSource1.File)
+            SessionCreated = True
 
             CisloSkupiny = ""
             Vyrobce = ""
@@ -178,18 +181,24 @@ Public Class Import_NastaveniExportu
                 i = i + 1
             Loop
 
-            CtlDataSource1.Close()
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            Try
+                If SessionCreated Then
+                    CtlDataSource1.Close()
 
-            Core.NETCore.Import.ImportSessions.EndSession(ImportSessionID, "")
+                    Core.NETCore.Import.ImportSessions.EndSession(ImportSessionID, "")
+                End If
+            Catch ex As Exception
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            End Try
             Started = False
             Stopped = False
             SetProgress()
             Application.DoEvents()
 
             SetTlacitka()
-
-        Catch ex As Exception
-            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
