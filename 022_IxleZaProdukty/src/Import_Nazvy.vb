@@ -48,8 +48,11 @@ Public Class Import_Nazvy
 
 
     Private Sub StartTHR()
+        Dim IDSession As Integer
+        Dim SessionOtevrena As Boolean = False
         Try
-            Dim IDSession As Integer = Core.NETCore.Import.ImportSessions.CreateSession("Oprava názvů", "", CtlDataSource1.File)
+            IDSession = Core.NETCore.Import.ImportSessions.CreateSession("Oprava názvů", "", CtlDataSource1.File)
+            SessionOtevrena = True
 
             Dim CisloSkupiny As String = ""
             Dim Vyrobce As String = ""
@@ -62,6 +65,7 @@ Public Class Import_Nazvy
                 If Stopped Then
                     Stopped = False
                     Started = False
+                    CtlDataSource1.Close()
                     GoTo Konec
                 End If
                 ' Appending "" turns a null cell into an empty string before Trim. The cell is
@@ -91,6 +95,7 @@ Public Class Import_Nazvy
 ' Both a finished and a stopped run pass here, so the session is ended and the buttons are
 ' restored either way.
 Konec:
+            SessionOtevrena = False
             Core.NETCore.Import.ImportSessions.EndSession(IDSession, "")
             Started = False
             Stopped = False
@@ -99,6 +104,14 @@ Konec:
             SetTlacitka()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
+            If SessionOtevrena Then
+                CtlDataSource1.Close()
+                Core.NETCore.Import.ImportSessions.EndSession(IDSession, "")
+            End If
         End Try
     End Sub
 
