@@ -127,6 +127,10 @@ Public Class Import_NewsInfo
 
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         End Try
 
     End Sub
