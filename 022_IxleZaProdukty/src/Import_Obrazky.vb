@@ -38,6 +38,7 @@ Public Class Import_Obrazky
     ''' Started is set before the run, so further Start clicks are ignored until it ends.
     ''' </summary>
     Private Sub Start()
+        Stopped = False
         Started = True
         SetTlacitka()
         StartTHR()
@@ -94,12 +95,13 @@ Public Class Import_Obrazky
                             ' The leading " ;" makes the first element a single space, which trims
                             ' to an empty suffix, so the bare image name is tried before the
                             ' listed suffixes. "a;b" becomes " ", "a", "b".
-                            altnames = Split(" ;" & txtAlternatives.Text, ";")
+                            altnames = (" ;" & txtAlternatives.Text).Split(New Char() {";"c}, System.StringSplitOptions.RemoveEmptyEntries)
                             extensions = Split(txtExtensions.Text, ";")
 
                             For Each altname As String In altnames
                                 For Each DefaultExtension As String In extensions
                                     altname = Trim(altname)
+                                    DefaultExtension = Trim(DefaultExtension)
                                     ' The folder is joined by plain concatenation, so txtDir must
                                     ' end with a backslash. "C:\img\" + "X1" + "a" + ".jpg" gives
                                     ' "C:\img\X1a.jpg".
@@ -135,7 +137,7 @@ Public Class Import_Obrazky
                     If chkSearchAlternativesNames.Checked = True And chkSearchAlternativesFileExtensions.Checked = False Then
                         If txtAlternatives.Text.Length > 0 Then
                             Dim altnames() As String
-                            altnames = Split(" ;" & txtAlternatives.Text, ";")
+                            altnames = (" ;" & txtAlternatives.Text).Split(New Char() {";"c}, System.StringSplitOptions.RemoveEmptyEntries)
 
                             For Each altname As String In altnames
 
@@ -170,6 +172,7 @@ Public Class Import_Obrazky
                             extensions = Split(txtExtensions.Text, ";")
 
                             For Each DefaultExtension As String In extensions
+                                DefaultExtension = Trim(DefaultExtension)
                                 Dim path As String = txtDir.Text & ImageName & "." & DefaultExtension
                                 Dim Name As String = ImageName & "." & DefaultExtension
 
@@ -206,7 +209,6 @@ Public Class Import_Obrazky
                 c = c + 1
             End While
 
-            CtlDataSource1.Close()
 EndProcess:
             Started = False
             Stopped = False
@@ -214,7 +216,12 @@ EndProcess:
             SetTlacitka()
 
         Catch ex As Exception
+            Started = False
+            Stopped = False
+            SetTlacitka()
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            CtlDataSource1.Close()
         End Try
     End Sub
 
