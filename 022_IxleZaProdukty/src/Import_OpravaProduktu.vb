@@ -68,6 +68,7 @@ Public Class Import_OpravaProduktu
             Dim lngSkupinaNowID As Integer
 
             Me.CtlDataSource1.Reopen()
+            Try
             While Me.CtlDataSource1.Data.Read
 
                 ' The stop flag is only seen because SetProgress calls DoEvents on every row,
@@ -90,7 +91,9 @@ Public Class Import_OpravaProduktu
 
                 ' With duplicates refused, the group is renamed only when no group with the new
                 ' code and brand is found (-1). Otherwise the row is only logged.
-                If chkNepovolitZdvojeni.Checked Then
+                If lngSkupinaID = -1 Then
+                    Me.txtError.AppendText("Skupina: " & strCislo & " značka: " & strVyrobceOrig & " nenalezena (oprava neprovedena)." & vbNewLine)
+                ElseIf chkNepovolitZdvojeni.Checked Then
                     If lngSkupinaNowID = -1 Then
                         'skupina zatim non-exist...
                         NETCore.Produkty.Skupina.KodSkupiny(lngSkupinaID) = strSkupina
@@ -114,14 +117,16 @@ Public Class Import_OpravaProduktu
                     End If
                 End If
 
-                ' Progress is reported before AktPos is incremented, so with 10 rows the label
-                ' runs from "0 z 10" to "9 z 10" and the bar never reaches its maximum.
-                Me.SetProgress(Me.CtlDataSource1.DataRowsCount, AktPos, "Probíhá import položky " & CStr(AktPos) & " z " & Me.CtlDataSource1.DataRowsCount & "...")
+                ' Progress is reported after AktPos is incremented, so with 10 rows the label
+                ' runs from "1 z 10" to "10 z 10" and the bar reaches its maximum.
                 AktPos = AktPos + 1
+                Me.SetProgress(Me.CtlDataSource1.DataRowsCount, AktPos, "Probíhá import položky " & CStr(AktPos) & " z " & Me.CtlDataSource1.DataRowsCount & "...")
             End While
 
+            Finally
             Me.CtlDataSource1.Close()
             Call NETCore.Import.ImportSessions.EndSession(lngSession, "")
+            End Try
 
             Started = False
             Stopped = False
@@ -132,6 +137,10 @@ Public Class Import_OpravaProduktu
 
         Catch ex As Exception
             Call NETCore.UI.ErrorHandler.HandleErr(ex, MethodInfo.GetCurrentMethod)
+            Started = False
+            Stopped = False
+            Call Me.SetProgress()
+            Call Me.SetTlacitka()
         End Try
 
     End Sub
