@@ -134,9 +134,10 @@ Public Class Import_Priplatky
     Private Sub StartTHR()
         Dim cmd As New SqlClient.SqlCommand
         cmd.Connection = Database.Connection
+        Dim ID_Session As Integer = 0
 
         Try
-            Dim ID_Session As Integer = Import.ImportSessions.CreateSession("Import příplatků ke kartám produktů", "", CtlDataSource1.File)
+            ID_Session = Import.ImportSessions.CreateSession("Import příplatků ke kartám produktů", "", CtlDataSource1.File)
 
             Dim CisloSkupiny As String = ""
             Dim Vyrobce As String = ""
@@ -166,6 +167,7 @@ Public Class Import_Priplatky
                 If Stopped = True Then
                     Stopped = False
                     Started = False
+                    CtlDataSource1.Close()
                     GoTo KonecImportu
                 End If
 
@@ -266,6 +268,12 @@ KonecImportu:
             SetTlacitka()
         Catch ex As Exception
             UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
+            CtlDataSource1.Close()
+            If ID_Session > 0 Then Import.ImportSessions.EndSession(ID_Session, "")
         Finally
             ' The command is closed even when the import fails.
             NETCore.Database.Close(cmd)
