@@ -140,8 +140,8 @@ Public Class Import_ProductAtelrBrand
 
 
             Loop
-            CtlDataSource1.Close()
 Konec:
+            CtlDataSource1.Close()
             ' Reached both after the last row and after Stop, so the import session is always
             ' ended either way.
             Core.NETCore.Import.ImportSessions.EndSession(ImportID, "")
@@ -155,6 +155,11 @@ Konec:
 
         Catch exc As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(exc, System.Reflection.MethodBase.GetCurrentMethod)
+            Started = False
+            Stopped = False
+            Me.SetProgress()
+            Me.SetTlacitka()
+            CtlDataSource1.Close()
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
