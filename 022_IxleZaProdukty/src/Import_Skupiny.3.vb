@@ -9,8 +9,9 @@ Partial Public Class Import_Skupiny
         ' Runs the whole import on the form. It stages every file row into the difference database
         ' under a new session, then runs each enabled step in a fixed order, logging each one to
         ' txtResults.
+        Dim ImportID As Integer = -1
+        Dim DataOtevrena As Boolean = False
         Try
-            Dim ImportID As Integer
 
 
 
@@ -63,6 +64,7 @@ Partial Public Class Import_Skupiny
             ' Reopen makes Data.Read start again from the first row of the file. Close after the
             ' loop releases it before the long database steps run.
             CtlDataSource1.Reopen()
+            DataOtevrena = True
 
             tbImport.Tabs(1).Selected = True
 
@@ -76,6 +78,8 @@ Partial Public Class Import_Skupiny
                 If Stopped = True Then
                     Stopped = False
                     Started = False
+                    CtlDataSource1.Close()
+                    DataOtevrena = False
                     GoTo Ukonceni
                 End If
 
@@ -178,6 +182,7 @@ Partial Public Class Import_Skupiny
                 Pozice += 1
             Loop
             CtlDataSource1.Close()
+            DataOtevrena = False
             txtResults.AppendText(Format(Now(), "dd.MM.yyyy HH:mm:ss") & " : Ukončen import diferenční databáze" & vbCrLf)
             Application.DoEvents()
             txtResults.AppendText("---------------------------------------------------------------------" & vbCrLf)
@@ -388,7 +393,7 @@ Partial Public Class Import_Skupiny
 
 ' Reached both after the last step and by every GoTo from a stop check, so a stopped import still
 ' clears its difference set and closes its session. An exception skips this block; the Catch
-' reports it and the Finally still runs.
+' reports it and does the same cleanup, and the Finally still runs.
 Ukonceni:
             SetProgress(1, 1, "Odstranění diferenční databáze...")
             Core.NETCore.Import.DifferencialDatabase.ClearDifferentialDatabase(ImportID)
@@ -419,6 +424,15 @@ Ukonceni:
             BtnStart.Enabled = False
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            If DataOtevrena = True Then CtlDataSource1.Close()
+            If ImportID <> -1 Then
+                Core.NETCore.Import.DifferencialDatabase.ClearDifferentialDatabase(ImportID)
+                Core.NETCore.Import.ImportSessions.EndSession(ImportID, Me.txtResults.Text)
+            End If
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         Finally
             ' Runs on every exit, including after an error handled by the Catch. It passes -1
             ' rather than ImportID, in addition to the clear for this import on the normal path.
