@@ -42,6 +42,9 @@ Partial Public Class Import_Skupiny
         nm_Kurz.Enabled = False
         nm_Kurz.Value = 1.0
 
+        ' Filling the TecDoc ID by manufacturer name starts on, as the brand ID column starts off.
+        chkUpdateTecDocIDByName.Checked = True
+
         ' Loaded is set only after all lists and the currency fields are filled.
         Loaded = True
         Me.SetProgress()

@@ -114,6 +114,7 @@ Partial Public Class Import_Skupiny
     End Sub
 
     Private Sub chkImportTecDocBrandID_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkImportTecDocBrandID.CheckedChanged
+        If chkImportTecDocBrandID.Checked = False Then chkUpdateTecDocIDByName.Checked = True
         SetTlacitka()
     End Sub
 
@@ -238,14 +239,13 @@ Partial Public Class Import_Skupiny
         End If
 
         ' The two options exclude each other. Importing the brand ID column unchecks and locks
-        ' filling the ID by manufacturer name. Without it, name-based filling is switched on but
-        ' can still be unchecked.
+        ' filling the ID by manufacturer name. Turning it off switches name-based filling on
+        ' (chkImportTecDocBrandID_CheckedChanged), and the user's choice stays.
         If chkImportTecDocBrandID.Checked = True Then
             cbo_IDVyrobce.Enabled = True
             chkUpdateTecDocIDByName.Checked = False
             chkUpdateTecDocIDByName.Enabled = False
         Else
-            chkUpdateTecDocIDByName.Checked = True
             chkUpdateTecDocIDByName.Enabled = True
             cbo_IDVyrobce.Enabled = False
 
@@ -359,6 +359,9 @@ Partial Public Class Import_Skupiny
             chkImportovatMinicross.Checked = False
             chkImportivatMinicrossStejny.Enabled = False
             chkImportivatMinicrossStejny.Checked = False
+            chkImportovatMinicrossVyrobce.Enabled = False
+            chkImportovatMinicrossVyrobce.Checked = False
+            cboObjednaciKod_Vyrobce.Enabled = False
             cboObjednaciKod.Enabled = False
             cboDodavatel.Enabled = False
             chkImportovatCeny.Checked = False
@@ -498,6 +501,7 @@ Partial Public Class Import_Skupiny
             iXMLSettingsLoaded = False
         Finally
             Loaded = True
+            SetTlacitka()
             If iXMLSettingsLoaded = False Then
                 Ixleza.Controls.UI.MsgboxTranslated("Chyba při načítání konfiguračního souboru!", MsgBoxStyle.Critical, Nothing, "")
             End If
