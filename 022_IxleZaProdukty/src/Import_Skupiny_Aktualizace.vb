@@ -184,9 +184,9 @@ Public Class Import_Skupiny_Aktualizace
     ''' SetTlacitka disables the mapping group and Start while Started is True.
     ''' </summary>
     Private Sub StartTHR()
+        Dim IDSession As Integer
         Try
 
-            Dim IDSession As Integer
             IDSession = Core.NETCore.Import.ImportSessions.CreateSession("Import skupin produktů", "", Me.CtlDataSource1.File)
 
             Dim CisloSkupiny As String = ""
@@ -217,6 +217,7 @@ Public Class Import_Skupiny_Aktualizace
                 If Stopped Then
                     Stopped = False
                     Started = False
+                    Me.CtlDataSource1.Close()
                     GoTo Konec
                 End If
 
@@ -360,6 +361,18 @@ Konec:
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Try
+                Me.CtlDataSource1.Close()
+            Catch
+            End Try
+            Try
+                If IDSession <> 0 Then Core.NETCore.Import.ImportSessions.EndSession(IDSession, "")
+            Catch
+            End Try
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         End Try
 
     End Sub
