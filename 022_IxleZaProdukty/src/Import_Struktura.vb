@@ -113,9 +113,10 @@ Public Class Import_Struktura
                 i += 1
 
             Loop
-            CtlDataSource1.Close()
         Catch
             Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.Exclamation, Nothing, "")
+        Finally
+            CtlDataSource1.Close()
         End Try
 
         ' The Catch swallows errors, so the session is ended after a full run, a stop or a failure
