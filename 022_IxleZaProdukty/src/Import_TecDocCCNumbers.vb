@@ -119,6 +119,7 @@ Public Class Import_TecDocCCNumbers
             Dim BatchCCNumbers As DifferencialDatabase.InsertBatch
 
             Dim DodavatelID As Integer
+            Dim SessionOpen As Boolean = False
             Dim LastVstup2ID As Integer
             Dim Katalog As CatalogTypes
 
@@ -139,6 +140,7 @@ Public Class Import_TecDocCCNumbers
                 ' The session ID is the key for staging the rows, applying them, reading failures
                 ' and clearing them. All of these must use the same value.
                 DodavatelID = Core.NETCore.Import.ImportSessions.CreateSession("Import příplatků ke kartám produktů", "", Me.CtlDataSource1.File)
+                SessionOpen = True
                 BatchCCNumbers = New DifferencialDatabase.InsertBatch(BatchSize)
                 CisloSkupiny = ""
                 Vyrobce = ""
@@ -186,6 +188,7 @@ Public Class Import_TecDocCCNumbers
                 ' The staging rows are still cleared and the session ended below, so a stop
                 ' discards the whole import.
                 If Stopped Then
+                    CtlDataSource1.Close()
                     Stopped = False
                     Started = False
                 Else
@@ -207,6 +210,7 @@ Public Class Import_TecDocCCNumbers
 
                 ' Uzavřít import
                 Core.NETCore.Import.ImportSessions.EndSession(DodavatelID, "")
+                SessionOpen = False
 
                 Started = False
                 Stopped = False
@@ -226,6 +230,16 @@ Public Class Import_TecDocCCNumbers
                 Started = False
                 Stopped = False
                 SetTlacitka()
+                Try
+                    CtlDataSource1.Close()
+                    If SessionOpen Then
+                        SessionOpen = False
+                        Core.NETCore.Import.DifferencialDatabase.ClearDifferentialDatabase(DodavatelID)
+                        Core.NETCore.Import.ImportSessions.EndSession(DodavatelID, "")
+                    End If
+                Catch ex2 As Exception
+                    Core.NETCore.UI.ErrorHandler.HandleErr(ex2, System.Reflection.MethodBase.GetCurrentMethod())
+                End Try
             End Try
 
         Finally
