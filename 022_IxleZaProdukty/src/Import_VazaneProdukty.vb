@@ -103,9 +103,12 @@ Public Class Import_VazaneProdukty
     End Sub
 
     Private Sub StartTHR()
+        Dim SessionID As Integer = 0
+        Dim SessionOpen As Boolean = False
         Try
 
-            Dim SessionID As Integer = Import.ImportSessions.CreateSession("Import příplatků ke kartám produktů", "", CtlDataSource1.File)
+            SessionID = Import.ImportSessions.CreateSession("Import příplatků ke kartám produktů", "", CtlDataSource1.File)
+            SessionOpen = True
 
             Dim CisloSkupiny As String = ""
             Dim VyrobceZnacka As String = ""
@@ -115,6 +118,7 @@ Public Class Import_VazaneProdukty
             Dim PriplatekMnozstvi As Double = 1
 
             Dim i As Integer = 0
+            Dim Vycistene As New System.Collections.Generic.HashSet(Of Integer)
 
             ' Reopening makes each run read from the first row again.
             CtlDataSource1.Reopen()
@@ -177,16 +181,16 @@ Public Class Import_VazaneProdukty
                         If chkDodavatel.Checked Then
                             Dim IdProdukt As Integer = Core.NETCore.Produkty.Produkt.GetID(IdSkupina, cboDodavatel.SelectedItem.DataValue, True)
                             If IdProdukt > 0 Then
-                                ' This runs for every row, so a later row for the same product
-                                ' removes the links that an earlier row added.
-                                If chkOdstranitPuvodni.Checked Then Core.NETCore.Produkty.Produkt.ChainedItemsClear(IdProdukt)
+                                ' The links are removed only for the first row of each product,
+                                ' so later rows for the same product keep the earlier links.
+                                If chkOdstranitPuvodni.Checked AndAlso Vycistene.Add(IdProdukt) Then Core.NETCore.Produkty.Produkt.ChainedItemsClear(IdProdukt)
                                 ' HasChainedItem keeps a surcharge from being linked twice to the
                                 ' same product when rows repeat.
-                                If Not Core.NETCore.Produkty.Produkt.HasChainedItem(IdProdukt, PriplatekId) Then Core.NETCore.Produkty.Produkt.ChainedItemsAdd(IdProdukt, PriplatekId, Core.NETCore.Produkty.Produkt.ChainedItemType.Separate, PriplatekCena, PriplatekMnozstvi, cboStat.SelectedItem.DataValue)
+                                If Not Core.NETCore.Produkty.Produkt.HasChainedItem(IdProdukt, PriplatekId) Then Core.NETCore.Produkty.Produkt.ChainedItemsAdd(IdProdukt, PriplatekId, Core.NETCore.Produkty.Produkt.ChainedItemType.Separate, PriplatekCena, PriplatekMnozstvi, If(chkOmezitNaStat.Checked, cboStat.SelectedItem.DataValue, -1))
                             End If
                         Else
-                            If chkOdstranitPuvodni.Checked Then Core.NETCore.Produkty.Produkt.ChainedItemsClear(IdSkupina)
-                            If Not Core.NETCore.Produkty.Produkt.HasChainedItem(IdSkupina, PriplatekId) Then Core.NETCore.Produkty.Produkt.ChainedItemsAdd(IdSkupina, PriplatekId, Core.NETCore.Produkty.Produkt.ChainedItemType.Separate, PriplatekCena, PriplatekMnozstvi, cboStat.SelectedItem.DataValue)
+                            If chkOdstranitPuvodni.Checked AndAlso Vycistene.Add(IdSkupina) Then Core.NETCore.Produkty.Produkt.ChainedItemsClear(IdSkupina)
+                            If Not Core.NETCore.Produkty.Produkt.HasChainedItem(IdSkupina, PriplatekId) Then Core.NETCore.Produkty.Produkt.ChainedItemsAdd(IdSkupina, PriplatekId, Core.NETCore.Produkty.Produkt.ChainedItemType.Separate, PriplatekCena, PriplatekMnozstvi, If(chkOmezitNaStat.Checked, cboStat.SelectedItem.DataValue, -1))
                         End If
 
                     End If
@@ -199,9 +203,10 @@ Public Class Import_VazaneProdukty
                 i += 1
 
             Loop
-            CtlDataSource1.Close()
 
 SPOJKA:
+            CtlDataSource1.Close()
+            SessionOpen = False
             Import.ImportSessions.EndSession(SessionID, "")
 
             Started = False
@@ -214,6 +219,12 @@ SPOJKA:
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
+            If SessionOpen Then Import.ImportSessions.EndSession(SessionID, "")
+            CtlDataSource1.Close()
         End Try
 
     End Sub
