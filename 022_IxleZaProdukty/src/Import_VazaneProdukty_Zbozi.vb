@@ -66,8 +66,10 @@ Public Class Import_VazaneProdukty_Zbozi
     End Sub
 
     Private Sub StartTHR()
+        Dim idsession As Integer? = Nothing
         Try
-            Dim idsession As Integer = Core.NETCore.Import.ImportSessions.CreateSession("Import příplatků ke kartám produktů", "", CtlDataSource1.File)
+            idsession = Core.NETCore.Import.ImportSessions.CreateSession("Import příplatků ke kartám produktů", "", CtlDataSource1.File)
+            Dim vycistene As New System.Collections.Generic.HashSet(Of Integer)
             Dim skup As String = ""
             Dim vyr As String = ""
             Dim kod As String = ""
@@ -113,25 +115,25 @@ Public Class Import_VazaneProdukty_Zbozi
                             ' group, not on the group itself.
                             Dim idkarty As Integer = Core.NETCore.Produkty.Produkt.GetID(idskup, cboDodavatel.SelectedItem.DataValue, True)
                             If idkarty > 0 Then
-                                ' Clearing runs for every matched row, just before the add, on
-                                ' both the card and the group.
-                                If chkOdstranitPuvodni.Checked Then Core.NETCore.Produkty.Produkt.ChainedItemsClear(idkarty)
-                                If chkOdstranitPuvodni.Checked Then Core.NETCore.Produkty.Produkt.ChainedItemsClear(idskup)
+                                ' Clearing runs once per card and group in a run, just before
+                                ' the first add, on both the card and the group.
+                                If chkOdstranitPuvodni.Checked AndAlso vycistene.Add(idkarty) Then Core.NETCore.Produkty.Produkt.ChainedItemsClear(idkarty)
+                                If chkOdstranitPuvodni.Checked AndAlso vycistene.Add(idskup) Then Core.NETCore.Produkty.Produkt.ChainedItemsClear(idskup)
                                 ' HasChainedItem stops a second link for the same pair, so a
                                 ' repeated row keeps the first row's price and quantity. The
-                                ' country is passed whether or not chkOmezitNaStat is checked.
-                                If Not Core.NETCore.Produkty.Produkt.HasChainedItem(idkarty, idkod) Then Core.NETCore.Produkty.Produkt.ChainedItemsAdd(idkarty, idkod, Core.NETCore.Produkty.Produkt.ChainedItemType.Fixed, cena, mnozstvi, cboStat.SelectedItem.DataValue)
+                                ' country is passed only when chkOmezitNaStat is checked.
+                                If Not Core.NETCore.Produkty.Produkt.HasChainedItem(idkarty, idkod) Then Core.NETCore.Produkty.Produkt.ChainedItemsAdd(idkarty, idkod, Core.NETCore.Produkty.Produkt.ChainedItemType.Fixed, cena, mnozstvi, If(chkOmezitNaStat.Checked, cboStat.SelectedItem.DataValue, -1))
                             End If
                         Else
                             ' Without a supplier, clearing wipes the group and every product card
                             ' listed under it.
-                            If chkOdstranitPuvodni.Checked Then
+                            If chkOdstranitPuvodni.Checked AndAlso vycistene.Add(idskup) Then
                                 Core.NETCore.Produkty.Produkt.ChainedItemsClear(idskup)
                                 For Each s As Integer In Core.NETCore.Produkty.Produkt.GetListProducts(idskup, True)
                                     Core.NETCore.Produkty.Produkt.ChainedItemsClear(s)
                                 Next
                             End If
-                            If Not Core.NETCore.Produkty.Produkt.HasChainedItem(idskup, idkod) Then Core.NETCore.Produkty.Produkt.ChainedItemsAdd(idskup, idkod, Core.NETCore.Produkty.Produkt.ChainedItemType.Fixed, cena, mnozstvi, cboStat.SelectedItem.DataValue)
+                            If Not Core.NETCore.Produkty.Produkt.HasChainedItem(idskup, idkod) Then Core.NETCore.Produkty.Produkt.ChainedItemsAdd(idskup, idkod, Core.NETCore.Produkty.Produkt.ChainedItemType.Fixed, cena, mnozstvi, If(chkOmezitNaStat.Checked, cboStat.SelectedItem.DataValue, -1))
                         End If
 
                     End If
@@ -142,9 +144,9 @@ Public Class Import_VazaneProdukty_Zbozi
                 SetProgress(CtlDataSource1.DataRowsCount, y, "Probíhá import položky " & y & " z " & CtlDataSource1.DataRowsCount & "...")
                 y += 1
             Loop
-            CtlDataSource1.Close()
 KONEC:
-            Core.NETCore.Import.ImportSessions.EndSession(idsession, "")
+            CtlDataSource1.Close()
+            Core.NETCore.Import.ImportSessions.EndSession(idsession.Value, "")
             Started = False
             Stopped = False
             SetProgress()
@@ -152,6 +154,12 @@ KONEC:
             SetTlacitka()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            CtlDataSource1.Close()
+            If idsession.HasValue Then Core.NETCore.Import.ImportSessions.EndSession(idsession.Value, "")
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         End Try
     End Sub
 
