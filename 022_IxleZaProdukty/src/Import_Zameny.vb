@@ -105,9 +105,12 @@ Public Class Import_Zameny
     Private Sub StartTHR()
         ' Rows are staged under a new session, then substitutions are built from that session,
         ' then the staged rows are removed and the session is closed.
+        Dim lngImportSession As Integer
+        Dim SessionOpen As Boolean = False
         Try
             'vytvorim jeste noveho importu
-            Dim lngImportSession As Integer = ImportSessions.CreateSession("Import záměn (náhrad)", "", CtlDataSource1.File)
+            lngImportSession = ImportSessions.CreateSession("Import záměn (náhrad)", "", CtlDataSource1.File)
+            SessionOpen = True
 
             'vytvorim dbc pro cely modul 
             Dim Batch As New DifferencialDatabase.InsertBatch(50)
@@ -213,6 +216,7 @@ Public Class Import_Zameny
             ' and session end below still run.
             If Stopped = True Then
                 Stopped = False : Started = False
+                CtlDataSource1.Close() 'Zavřeme CtlDataSource1
             Else
                 CtlDataSource1.Close() 'Zavřeme CtlDataSource1
                 'zavrit commit a clear batched
@@ -254,6 +258,7 @@ Public Class Import_Zameny
             ' The session stores the log as it is at this point, so lines appended afterwards are
             ' not saved with it.
             ImportSessions.EndSession(lngImportSession, txtResults.Text)
+            SessionOpen = False
             txtResults.AppendText("---------------------------------------------------------------------" & vbNewLine)
             Application.DoEvents()
 
@@ -270,6 +275,12 @@ Public Class Import_Zameny
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
+            If SessionOpen Then ImportSessions.EndSession(lngImportSession, txtResults.Text)
+            CtlDataSource1.Close() 'Zavřeme CtlDataSource1
         Finally
             ' Runs on every exit, including after an exception reported by the handler.
             DifferencialDatabase.ClearDifferentialDatabase(-1)
