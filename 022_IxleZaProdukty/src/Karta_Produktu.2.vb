@@ -90,6 +90,9 @@ Partial Public Class Karta_Produktu
                 Core.NETCore.Database.Close(Dr1, Com1)
                 Me.DialogResult = Windows.Forms.DialogResult.None
                 Me.Close()
+                Me.Cursor = Cursors.Default
+                MainForm.GetNew.SetCursor(Cursors.Default)
+                Exit Sub
             End If
 
             Dr1.Close()
