@@ -746,7 +746,7 @@ Partial Class Karta_Skupiny
         Appearance8.FontData.ItalicAsString = "False"
         Appearance8.ForeColor = System.Drawing.Color.Black
         Appearance8.TextHAlignAsString = "Right"
-        Appearance8.TextTrimming = Infragistics.Win.TextTrimming.CharacterEllipsis
+        Appearance8.TextTrimming = Infragistics.Win.TextTrimming.EllipsisCharacter
         Appearance8.TextVAlignAsString = "Middle"
         Me.Label9.Appearance = Appearance8
         Me.Label9.AutoTranslate = True
