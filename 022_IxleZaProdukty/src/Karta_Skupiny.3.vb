@@ -25,6 +25,7 @@ Partial Public Class Karta_Skupiny
                 Dim SQL_Select As New SqlClient.SqlCommand("SELECT * FROM SKLAD_Produkty with (nolock) where ID=@ID", Core.NETCore.Database.Connection)
                 SQL_Select.Parameters.AddWithValue("@ID", ID)
                 Dim Reader As SqlClient.SqlDataReader = SQL_Select.ExecuteReader
+                Try
                 ' If no row matches the ID, the editors keep whatever values they already held.
                 ' The reader is still closed and the sub-controls still load.
                 If Reader.Read Then
@@ -114,10 +115,12 @@ Partial Public Class Karta_Skupiny
                     Me.nmBodovaHodnotaNakup.Value = Core.NETCore.Produkty.Skupina.BonusovySystem_BodovaHodnotaNakup(Me.ID)
 
                 End If
+                Finally
                 ' Close the reader before any further command runs on the shared connection.
                 ' Without MARS, ADO.NET allows only one open reader per connection, so the
                 ' sub-control loads below depend on this order.
                 Core.NETCore.Database.Close(Reader, SQL_Select)
+                End Try
                 ' The product sublist and images load only for an existing group. A new group
                 ' skips them.
                 Me.ctlProdukty.Nacist(Me.ID)
