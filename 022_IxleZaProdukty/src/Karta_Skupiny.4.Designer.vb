@@ -627,7 +627,7 @@ Partial Public Class Karta_Skupiny
         Me.ILabel9.Name = "ILabel9"
         Me.ILabel9.Size = New System.Drawing.Size(142, 17)
         Me.ILabel9.TabIndex = 362
-        Me.ILabel9.Tag = "<LS:92#>"
+        Me.ILabel9.Tag = ""
         Me.ILabel9.Text = "Hodnota při nákupu :"
         '
         'UltraLabel23
