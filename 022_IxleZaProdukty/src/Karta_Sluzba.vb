@@ -9,6 +9,7 @@ Public Class Karta_Sluzba
     Inherits Ixleza.Controls.IForm
 
     Private AddNewMode As Boolean = False
+    Private UlozeniSelhalo As Boolean = False
 
     ''' <summary>
     ''' With AddNewMode True, the row was created for this card and is deleted again unless the card
@@ -101,6 +102,7 @@ Public Class Karta_Sluzba
 
     Public Sub Ulozit()
         Dim Prikaz As New SqlClient.SqlCommand
+        UlozeniSelhalo = False
 
         Prikaz.Connection = Core.NETCore.Database.Connection
 
@@ -134,6 +136,7 @@ Public Class Karta_Sluzba
             Synaptic_Sluzby_Ceny1.Ulozit()
 
         Catch ex As Exception
+            UlozeniSelhalo = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             Core.NETCore.Database.Close(Prikaz)
@@ -189,7 +192,7 @@ Public Class Karta_Sluzba
         SetTlacitka()
     End Sub
 
-    Private Sub TxtNazev2_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TxtNazev2_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtNazev2.ValueChanged
         SetTlacitka()
     End Sub
 
@@ -227,6 +230,8 @@ Public Class Karta_Sluzba
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
+                    ' Keeps the form open when saving failed.
+                    If UlozeniSelhalo Then e.Cancel = True
                 Else
                     ' Keeps the form open so the user can correct the code.
                     e.Cancel = True
