@@ -24,6 +24,8 @@ Public Class PCLProdukty
         Return Add(IDSkupina, -1, Open)
     End Function
     Public Function Add(ByVal IDSkupina As Integer, ByVal IDDodavatel As Integer, ByVal Open As Boolean) As Integer Implements NETCore.Produkty.IxlezaInterface_Produkt.Add
+        Dim NewID As Integer = -1
+        Dim Ulozeno As Boolean = False
         Try
             ' -1 is the picker's cancel value, so the check is repeated after asking.
             If IDDodavatel = -1 Then IDDodavatel = Core.NETCore.Produkty.UI.GetNew.VyberDodavatele("")
@@ -35,7 +37,7 @@ Public Class PCLProdukty
                 MsgboxTranslated(Translator.LocalizedString(876), MsgBoxStyle.Information, Nothing, "")
                 Return -1
             End If
-            Dim NewID As Integer = Core.NETCore.Produkty.Produkt.GetID(IDSkupina, IDDodavatel, True)
+            NewID = Core.NETCore.Produkty.Produkt.GetID(IDSkupina, IDDodavatel, True)
             Dim F As New frmAddProdukt(NewID, IDSkupina, IDDodavatel)
             If F.ShowDialog <> DialogResult.OK Then
                 ' Cancelling the form deletes the product created for NewID, leaving no record
@@ -43,6 +45,7 @@ Public Class PCLProdukty
                 Core.NETCore.Produkty.Produkt.Delete(NewID, False, False, True)
                 Return -1
             End If
+            Ulozeno = True
             If Open Then
                 Dim K As New Karta_Produktu(NewID, IDSkupina, IDDodavatel, True)
                 If Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(CurrentConnection.mdCurrent.User.ID) Then
@@ -62,6 +65,11 @@ Public Class PCLProdukty
             Return NewID
         Catch ex As Exception
             MsgboxTranslated(Translator.LocalizedString(875) & ex.ToString, MsgBoxStyle.Exclamation, Nothing, "")
+            Try
+                If NewID > 0 AndAlso Not Ulozeno Then Core.NETCore.Produkty.Produkt.Delete(NewID, False, False, True)
+            Catch
+            End Try
+            Return -1
         End Try
     End Function
     Public Function AddSuplierCode(ByVal IDProdukt As Integer) As Integer Implements NETCore.Produkty.IxlezaInterface_Produkt.AddSuplierCode
