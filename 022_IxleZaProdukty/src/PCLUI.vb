@@ -27,18 +27,20 @@ Public Class PCLUI
         End Try
     End Function
     Public Function VyberDodavatele(ByVal HledanyText As String) As Integer Implements NETCore.Produkty.IxlezaInterface_UI.VyberDodavatele
-        Dim F As New Get_Dodavatel(HledanyText)
-        ' Val yields 0 when F.ID has no leading number. Only a cancelled dialog gives -1.
-        If F.ShowDialog = DialogResult.OK Then Return Val(F.ID)
+        Using F As New Get_Dodavatel(HledanyText)
+            ' Val yields 0 when F.ID has no leading number. Only a cancelled dialog gives -1.
+            If F.ShowDialog = DialogResult.OK Then Return Val(F.ID)
+        End Using
         Return -1
     End Function
     Public Function GetProductFullForm() As Integer Implements NETCore.Produkty.IxlezaInterface_UI.GetProductFullForm
-        Dim f As New frmList_Skupiny(True)
-        If f.ShowDialog = DialogResult.OK Then
-            Return f.Grd.SelectedID
-        Else
-            Return -1
-        End If
+        Using f As New frmList_Skupiny(True)
+            If f.ShowDialog = DialogResult.OK Then
+                Return f.Grd.SelectedID
+            Else
+                Return -1
+            End If
+        End Using
     End Function
 
 End Class
