@@ -57,13 +57,17 @@ Public Class SetEshopStructure
         Dim oComm As New SqlClient.SqlCommand("UPDATE SKLAD_Produkty_EshopStructure SET Nazev=@Nazev, " _
                                               & "Popis=@Popis, " _
                                               & "SortIndex=@SortIndex, " _
-                                              & "ShowBB=@ShowBB, " _
+                                              & "ShowBB=COALESCE(@ShowBB, ShowBB), " _
                                               & "OnStockOnly=@OnStockOnly" _
                                               & " WHERE ID=@ID", Database.Connection)
         oComm.Parameters.AddWithValue("@Nazev", Me.iFolderName)
         oComm.Parameters.AddWithValue("@Popis", Strings.Left(Me.txtPopis.Text, 800))
         oComm.Parameters.AddWithValue("@SortIndex", Me.nmSortIndex.Value)
-        oComm.Parameters.AddWithValue("@ShowBB", Val(Me.cboShowBB.SelectedItem.DataValue))
+        If Me.cboShowBB.SelectedItem Is Nothing Then
+            oComm.Parameters.AddWithValue("@ShowBB", DBNull.Value)
+        Else
+            oComm.Parameters.AddWithValue("@ShowBB", Val(Me.cboShowBB.SelectedItem.DataValue))
+        End If
         oComm.Parameters.AddWithValue("@OnStockOnly", IIf(Me.chkOnlyOnStock.Checked, 1, 0))
         oComm.Parameters.AddWithValue("@ID", Me.iID)
         oComm.ExecuteNonQuery()
