@@ -526,12 +526,12 @@ Partial Public Class Synaptic_Produkty_Ceny
             ' A negative margin shows in crimson.
             If NETCore.Database.cSysnum(e.Row.Cells("Marze").Value & "") < 0.0 Then
                 e.Row.Cells("Rabat_Castka").Appearance.ForeColor = Color.Crimson
-                e.Row.Cells("Rabat_Procenta").Appearance.ForeColor = Color.Crimson
+                If Me.iTypSlevy = TypSlevy.MARZE Then e.Row.Cells("Rabat_Procenta").Appearance.ForeColor = Color.Crimson
                 e.Row.Cells("Prodejni_Cena").Appearance.ForeColor = Color.Crimson
                 e.Row.Cells("Marze").Appearance.ForeColor = Color.Crimson
             Else
                 e.Row.Cells("Rabat_Castka").Appearance.ForeColor = Color.Black
-                e.Row.Cells("Rabat_Procenta").Appearance.ForeColor = Color.Black
+                If Me.iTypSlevy = TypSlevy.MARZE Then e.Row.Cells("Rabat_Procenta").Appearance.ForeColor = Color.Black
                 e.Row.Cells("Prodejni_Cena").Appearance.ForeColor = Color.Black
                 e.Row.Cells("Marze").Appearance.ForeColor = Color.Black
             End If
@@ -591,15 +591,15 @@ Partial Public Class Synaptic_Produkty_Ceny
                     End If
                 End If
             Case "Recount"
-                NETCore.Ceny.Prodejni.Produktove.NavrhnoutCenyProduktu(Me.iIDPodprodukt, Me.cboRegionlaniCenik.SelectedItem.DataValue)
-                Me.Nacist()
-            Case "Export"
                 ' A price lock on the card needs confirmation; answering No cancels.
                 If NETCore.Produkty.Produkt.Price_LockedCen(Me.iIDPodprodukt) = True Then
                     If MsgboxTranslated("Karta ma zámek cen. Přesto provést?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then
                         Exit Sub
                     End If
                 End If
+                NETCore.Ceny.Prodejni.Produktove.NavrhnoutCenyProduktu(Me.iIDPodprodukt, Me.cboRegionlaniCenik.SelectedItem.DataValue)
+                Me.Nacist()
+            Case "Export"
                 NETCore.Exporting.DataExporter.ExportGrid(Me.Grd)
             Case "Aktualizovat"
                 Me.Nacist()
