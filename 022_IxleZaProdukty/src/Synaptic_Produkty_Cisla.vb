@@ -143,8 +143,10 @@ Public Class Synaptic_Produkty_Cisla
             Cmd.Parameters.Append(Cmd.CreateParameter("Kod_Zbozi", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Len(Trim(Cislo)), 1), Trim(Cislo)))
             Rst.Open(Cmd, , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If Not Rst.EOF Then
+                Rst.Close()
                 Return True
             Else
+                Rst.Close()
                 Return False
             End If
         Catch
