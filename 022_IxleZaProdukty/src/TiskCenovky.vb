@@ -34,7 +34,8 @@ Partial Public Class TiskCenovky
                 Core.Printing.UI.GetList_Printers(Me.CboTiskarna, "", Core.Enums.PrinterUseTCPServer.ServerDefault)
                 Application.DoEvents()
             End Try
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
     Public ReadOnly Property ReportID() As Integer
@@ -68,7 +69,7 @@ Partial Public Class TiskCenovky
     End Sub
 
     Private Sub CboDokument_EditorButtonClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles CboDokument.EditorButtonClick
-        If e.Button.Key = "Set" Then
+        If e.Button.Key = "Set" AndAlso CboDokument.SelectedItem IsNot Nothing Then
             Core.Printing.UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
         End If
     End Sub
@@ -90,7 +91,12 @@ Partial Public Class TiskCenovky
             CboDokument.Enabled = True
             Dim PDS As Core.[Shared].Setting.Structures.PrintDocumentSetting
 
-            PDS = Core.Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
+            Try
+                PDS = Core.Setting.SettingForPrint.DocumentSetting(CboDokument.SelectedItem.DataValue)
+            Catch ex As Exception
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+                Exit Sub
+            End Try
 
             ' Picking a template replaces the user's copy count and printer with that template's
             ' saved ones.
