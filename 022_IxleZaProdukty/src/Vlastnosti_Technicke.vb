@@ -50,11 +50,12 @@ Public Class Vlastnosti_Technicke
     Public Sub vls_Add()
         Try
             ' The new ID is reserved before the dialog opens. True marks the dialog as adding.
-            Dim frm As New Add_Vlastnost(Database.NewID("CROSS_Vlastnosti"), iIDProdukt, True, Core.NETCore.Produkty.Enums.NumberType.Produkt)
-            If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Nacist()
-                Return
-            End If
+            Using frm As New Add_Vlastnost(Database.NewID("CROSS_Vlastnosti"), iIDProdukt, True, Core.NETCore.Produkty.Enums.NumberType.Produkt)
+                If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    Nacist()
+                    Return
+                End If
+            End Using
         Catch
             MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
@@ -63,11 +64,12 @@ Public Class Vlastnosti_Technicke
         Try
             ' This needs at least one selected row. With none, Rows(0) throws and the error is
             ' shown in a message box.
-            Dim frm As New Add_Vlastnost(CInt(Val(Grd.Selected.Rows(0).Cells("ID").Value)), iIDProdukt, False, Core.NETCore.Produkty.Enums.NumberType.Produkt)
-            If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Nacist()
-                Return
-            End If
+            Using frm As New Add_Vlastnost(CInt(Val(Grd.Selected.Rows(0).Cells("ID").Value)), iIDProdukt, False, Core.NETCore.Produkty.Enums.NumberType.Produkt)
+                If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    Nacist()
+                    Return
+                End If
+            End Using
         Catch
             MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
@@ -121,9 +123,9 @@ Public Class Vlastnosti_Technicke
 
     Private Sub Grd_InitializeRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) Handles Grd.InitializeRow
         Try
-            ' Appending "" turns a DBNull into "", and Val then gives 0. A missing number and a
+            ' A DBNull or Nothing counts as 0. A missing number and a
             ' zero number are both grayed.
-            If Val(e.Row.Cells("Hodnota_Cislo").Value & "") = 0 Then
+            If IsDBNull(e.Row.Cells("Hodnota_Cislo").Value) OrElse Convert.ToDouble(e.Row.Cells("Hodnota_Cislo").Value) = 0 Then
                 e.Row.Cells("Hodnota_Text").Appearance.ForeColor = Color.Gray
             End If
         Catch
@@ -169,7 +171,7 @@ Public Class Vlastnosti_Technicke
 
 
     ''' <summary>
-    ''' Any error from the actions is swallowed here without a message.
+    ''' Any error from the actions is reported through ErrorHandler.
     ''' </summary>
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles TBMain.ToolClick
         Try
@@ -182,7 +184,8 @@ Public Class Vlastnosti_Technicke
             Select Case e.Tool.Key
                 Case "Aktualizovat" : Nacist()
             End Select
-        Catch
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 End Class
