@@ -157,7 +157,8 @@ Public Class ctlAkceInfoPolozky
                 e.Row.Cells("Akce").Value = e.Row.Cells("Typ").Value & "   (" & Format(cSysnum(e.Row.Cells("Sleva").Value & ""), "#0.00") & " %)"
             End If
 
-        Catch
+        Catch ex As Exception
+            System.Diagnostics.Trace.WriteLine(ex.ToString())
         End Try
     End Sub
 End Class
