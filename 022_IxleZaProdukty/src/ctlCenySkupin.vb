@@ -68,6 +68,7 @@ Public Class ctlCenySkupin
     ''' because both read the selected area.
     ''' </summary>
     Public Sub Nacist(ByVal IDSkupina As Integer)
+        Me.Loaded = False
         NETCore.PriceAreas.UI.FillListOfPriceAreas(Me.cboRegionlaniCenik, -1)
 
         iIDSkupina = IDSkupina
@@ -660,7 +661,7 @@ Public Class ctlCenySkupin
             If Val(e.Row.Cells("ID").Value & "") > 0 AndAlso e.Row.Cells("IsDynamic").Value = 0 Then
                 Select Case CInt(e.Row.Cells("PriceLevelOption").Value)
                     Case 0
-                        e.Row.Cells("Rabat_Procenta").Appearance = Grd.DisplayLayout.Appearances("ApPriceLevelOption")
+                        If iTypSlevy = TypSlevy.ByProduct Then e.Row.Cells("Rabat_Procenta").Appearance = Grd.DisplayLayout.Appearances("ApPriceLevelOption")
                     Case 1
                         e.Row.Cells("Prodejni_Cena").Appearance = Grd.DisplayLayout.Appearances("ApPriceLevelOption")
                 End Select
@@ -670,12 +671,12 @@ Public Class ctlCenySkupin
             ' so a row that later turns positive loses the crimson.
             If NETCore.Database.cSysnum(e.Row.Cells("Marze").Value & "") < 0 Then
                 e.Row.Cells("Rabat_Castka").Appearance.ForeColor = Color.Crimson
-                e.Row.Cells("Rabat_Procenta").Appearance.ForeColor = Color.Crimson
+                If iTypSlevy = TypSlevy.ByProduct Then e.Row.Cells("Rabat_Procenta").Appearance.ForeColor = Color.Crimson
                 e.Row.Cells("Prodejni_Cena").Appearance.ForeColor = Color.Crimson
                 e.Row.Cells("Marze").Appearance.ForeColor = Color.Crimson
             Else
                 e.Row.Cells("Rabat_Castka").Appearance.ForeColor = Nothing
-                e.Row.Cells("Rabat_Procenta").Appearance.ForeColor = Nothing
+                If iTypSlevy = TypSlevy.ByProduct Then e.Row.Cells("Rabat_Procenta").Appearance.ForeColor = Nothing
                 e.Row.Cells("Prodejni_Cena").Appearance.ForeColor = Nothing
                 e.Row.Cells("Marze").Appearance.ForeColor = Nothing
             End If
