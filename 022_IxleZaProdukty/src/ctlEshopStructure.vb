@@ -265,7 +265,7 @@ Public Class ctlEshopStructure
     Dim iInitialized As Boolean = False
     Public ReadOnly Property Initialized As Boolean
         Get
-            Return iInitialized
+            Return isInitialized
         End Get
     End Property
 
@@ -659,7 +659,7 @@ Public Class ctlEshopStructure
 
     End Sub
     Public Sub CopyFolder(ByVal IDCopied As Integer, ByVal IDNewParent As Integer)
-        Dim NewID As Integer = NETCore.Database.NewID("FILES_Slozky")
+        Dim NewID As Integer = NETCore.Database.NewID("SKLAD_Produkty_EshopStructure")
         CopyFolderRecord(IDCopied, NewID, IDNewParent)
 
         UltraTree1.GetNodeByKey(IDNewParent).Nodes.Add(NewID, UltraTree1.GetNodeByKey(IDCopied).Text)
