@@ -80,8 +80,8 @@ Public Class ctlEshopStructureSelector
             Else
                 RaiseEvent OnSelect(-1)
             End If
-        Catch
-
+        Catch ex As Exception
+            HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
