@@ -54,7 +54,7 @@ Public Class ctlPPPodminky
             "					SKLAD_Produkty_Akce_SPEC_Podminky.IDSkupina, " & _
             "					CASE WHEN isnull(SKLAD_Produkty_Akce_SPEC_Podminky.ID_Typ,0) = 0 THEN 'Položka' ELSE 'Skupina zboží' END as TypPolozky , " & _
             "					CASE " & _
-            "					WHEN isnull(SKLAD_Produkty_Akce_SPEC_Podminky.ID_Typ,0) = 0 THEN SKLAD_Produkty.Kod_Zbozi + ' ' + SKLAD_Produkty.TecDoc_BrandName + ' - ' + ltrim(isnull(SKLAD_CIS_Nazvy.Nazev,'') + ' ' + isnull(SKLAD_Produkty.Nazev_2,''))   " & _
+            "					WHEN isnull(SKLAD_Produkty_Akce_SPEC_Podminky.ID_Typ,0) = 0 THEN SKLAD_Produkty.Kod_Zbozi + ' ' + isnull(SKLAD_Produkty.TecDoc_BrandName,'') + ' - ' + ltrim(isnull(SKLAD_CIS_Nazvy.Nazev,'') + ' ' + isnull(SKLAD_Produkty.Nazev_2,''))   " & _
             "					ELSE isnull(PSkupiny.Nazev,'*')  + '\' + isnull(PPodskupiny.Nazev,'*') " & _
             "					END as Polozka, " & _
             "					SKLAD_Produkty_Akce_SPEC_Podminky.Mnozstvi  " & _
@@ -204,7 +204,7 @@ Public Class ctlPPPodminky
         Try
 
             ' The toolbar and the popup menu share these tool keys, so both land here. Any
-            ' exception escaping a branch ends in the empty Catch without a message.
+            ' exception escaping a branch is passed to the error handler.
             Select Case e.Tool.Key
                 Case "Add"
                     AddProduct()
@@ -220,8 +220,8 @@ Public Class ctlPPPodminky
                     Nacist()
             End Select
 
-        Catch
-
+        Catch ee As Exception
+            ErrorHandler.HandleErr(ee, MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
