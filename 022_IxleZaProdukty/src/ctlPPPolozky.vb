@@ -213,7 +213,8 @@ Public Class ctlPPPolozky
                     Nacist()
             End Select
 
-        Catch
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
