@@ -53,13 +53,14 @@ Public Class ctlSPECPolozky
             ' The ID is taken before the dialog opens and is passed to the form in add mode.
             Dim newId As Integer = Core.NETCore.Database.NewID("SKLAD_Produkty_Akce_SPEC")
 
-            Dim frm As New frmPodminenaPolozka(newId, iIDAkce, Ixleza.Controls.Enums.OpenModeList.add)
+            Using frm As New frmPodminenaPolozka(newId, iIDAkce, Ixleza.Controls.Enums.OpenModeList.add)
             ' The list is reloaded only when the dialog returns OK.
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
                 Nacist()
 
             End If
+            End Using
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
@@ -67,12 +68,13 @@ Public Class ctlSPECPolozky
 
     Private Sub Edit()
         Try
-            Dim frm As New frmPodminenaPolozka(Grd.SelectedID, iIDAkce, Ixleza.Controls.Enums.OpenModeList.edit)
+            Using frm As New frmPodminenaPolozka(Grd.SelectedID, iIDAkce, Ixleza.Controls.Enums.OpenModeList.edit)
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
                 Nacist()
 
             End If
+            End Using
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
@@ -122,7 +124,7 @@ Public Class ctlSPECPolozky
 
     ''' <summary>
     ''' Keys must match the tool keys set in the designer. Exceptions not handled inside the called
-    ''' methods, such as those from Delete, are discarded by the empty Catch.
+    ''' methods, such as those from Delete, are reported through the error handler.
     ''' </summary>
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
         Try
@@ -134,7 +136,9 @@ Public Class ctlSPECPolozky
                 Case "Refresh" : Nacist()
             End Select
 
-        Catch : End Try
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
+        End Try
     End Sub
 
     Private Sub Grd_OnSelectionChange() Handles Grd.OnSelectionChange
