@@ -120,8 +120,9 @@ Public Class ctlSkupinaEAN
         Try
             If Grd.Selected.Rows.Count <> 1 Then Return
             Edit()
-        Catch
-
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Me.Nacist(Me.IDSkupina)
         End Try
 
     End Sub
