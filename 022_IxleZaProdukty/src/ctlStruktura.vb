@@ -108,7 +108,7 @@ Partial Public Class ctlStruktura
             Case "Add"
                 If treeStructure.SelectedNodes.Count > 0 Then
                     If InStr(treeStructure.SelectedNodes(0).Key, "_L2") Then
-                        NewID = NETCore.Produkty.Struktura.AddSortiment(TSaver.TranslateObject("Nová skupina"), Val(treeStructure.SelectedNodes(0).Key), -1)
+                        NewID = NETCore.Produkty.Struktura.AddSortiment(TSaver.TranslateObject("Nový sortiment"), Val(treeStructure.SelectedNodes(0).Key), -1)
                         NewGroupNode = New UltraTreeNode
                         NewGroupNode.Text = TSaver.TranslateObject("Nový sortiment")
                         ' A new sortiment gets "<id>_L3", while loaded ones get "<id>_Sort_L3".
@@ -124,7 +124,7 @@ Partial Public Class ctlStruktura
                         ' CellValueChanged.
                         NewGroupNode.BeginEdit()
                     ElseIf InStr(treeStructure.SelectedNodes(0).Key, "_L1") Then
-                        NewID = NETCore.Produkty.Struktura.AddPodskupina(TSaver.TranslateObject("Nová skupina"), Val(treeStructure.SelectedNodes(0).Key), -1)
+                        NewID = NETCore.Produkty.Struktura.AddPodskupina("Nová podskupina", Val(treeStructure.SelectedNodes(0).Key), -1)
 
                         NewGroupNode = New UltraTreeNode
                         NewGroupNode.Text = "Nová podskupina"
@@ -167,18 +167,26 @@ Partial Public Class ctlStruktura
                         MsgboxTranslated(Translator.LocalizedString(834), MsgBoxStyle.Information, Nothing, "")
                         Exit Sub
                     ElseIf InStr(treeStructure.SelectedNodes(0).Key, "_L1") Then
-                        ' Deleting a group reloads the whole tree. Deleting a subgroup or
-                        ' sortiment only removes that node from its parent.
+                        ' Deleting a group reloads the whole tree. Deleting subgroups or
+                        ' sortiments only removes the selected nodes from their parents.
                         NETCore.Produkty.Struktura.OdstranitSkupinu(Val(treeStructure.SelectedNodes(0).Key))
                         Nacist()
                     ElseIf InStr(treeStructure.SelectedNodes(0).Key, "_L2") Then
-                        NETCore.Produkty.Struktura.OdstranitPodskupinu(Val(treeStructure.SelectedNodes(0).Key))
-                        Dim pnode As UltraTreeNode = treeStructure.SelectedNodes(0).Parent
-                        pnode.Nodes(treeStructure.SelectedNodes(0).Key).Remove()
+                        For Each n As UltraTreeNode In VybraneUzly()
+                            If InStr(n.Key, "_L2") Then
+                                NETCore.Produkty.Struktura.OdstranitPodskupinu(Val(n.Key))
+                                Dim pnode As UltraTreeNode = n.Parent
+                                pnode.Nodes(n.Key).Remove()
+                            End If
+                        Next
                     ElseIf InStr(treeStructure.SelectedNodes(0).Key, "_L3") Then
-                        NETCore.Produkty.Struktura.OdstranitSortiment(Val(treeStructure.SelectedNodes(0).Key))
-                        Dim pnode As UltraTreeNode = treeStructure.SelectedNodes(0).Parent
-                        pnode.Nodes(treeStructure.SelectedNodes(0).Key).Remove()
+                        For Each n As UltraTreeNode In VybraneUzly()
+                            If InStr(n.Key, "_L3") Then
+                                NETCore.Produkty.Struktura.OdstranitSortiment(Val(n.Key))
+                                Dim pnode As UltraTreeNode = n.Parent
+                                pnode.Nodes(n.Key).Remove()
+                            End If
+                        Next
                     ElseIf InStr(treeStructure.SelectedNodes(0).Key, "_L0") Then
                         MsgboxTranslated(Translator.LocalizedString(831), MsgBoxStyle.Information, Nothing, "")
                         Exit Sub
@@ -236,14 +244,16 @@ Partial Public Class ctlStruktura
             Case "MakeInventura"
                 ' The inventory level comes from the tree depth (1 to 3). A level-0 node starts
                 ' nothing.
-                Select Case treeStructure.SelectedNodes(0).Level
-                    Case 1
-                        MakeInventura(Enums.UrovenSkladu.Skupina, Val(treeStructure.SelectedNodes(0).Key), Trim(treeStructure.SelectedNodes(0).Text))
-                    Case 2
-                        MakeInventura(Enums.UrovenSkladu.Podskupina, Val(treeStructure.SelectedNodes(0).Key), Trim(treeStructure.SelectedNodes(0).Text))
-                    Case 3
-                        MakeInventura(Enums.UrovenSkladu.Sortiment, Val(treeStructure.SelectedNodes(0).Key), Trim(treeStructure.SelectedNodes(0).Text))
-                End Select
+                If treeStructure.SelectedNodes.Count > 0 Then
+                    Select Case treeStructure.SelectedNodes(0).Level
+                        Case 1
+                            MakeInventura(Enums.UrovenSkladu.Skupina, Val(treeStructure.SelectedNodes(0).Key), Trim(treeStructure.SelectedNodes(0).Text))
+                        Case 2
+                            MakeInventura(Enums.UrovenSkladu.Podskupina, Val(treeStructure.SelectedNodes(0).Key), Trim(treeStructure.SelectedNodes(0).Text))
+                        Case 3
+                            MakeInventura(Enums.UrovenSkladu.Sortiment, Val(treeStructure.SelectedNodes(0).Key), Trim(treeStructure.SelectedNodes(0).Text))
+                    End Select
+                End If
         End Select
     End Sub
 #End Region
@@ -699,6 +709,23 @@ Partial Public Class ctlStruktura
         End If
 
     End Sub
+    Private Sub UlozitNazev(ByVal node As UltraTreeNode)
+        Select Case node.Level
+            Case 1
+                NETCore.Produkty.Struktura.NazevSkupiny(Val(node.Key)) = node.Cells("Nazev").Value
+            Case 2
+                NETCore.Produkty.Struktura.NazevPodskupiny(Val(node.Key)) = node.Cells("Nazev").Value
+            Case 3
+                NETCore.Produkty.Struktura.NazevSortimentu(Val(node.Key)) = node.Cells("Nazev").Value
+        End Select
+    End Sub
+    Private Function VybraneUzly() As System.Collections.Generic.List(Of UltraTreeNode)
+        Dim uzly As New System.Collections.Generic.List(Of UltraTreeNode)
+        For Each n As UltraTreeNode In treeStructure.SelectedNodes
+            uzly.Add(n)
+        Next
+        Return uzly
+    End Function
     Private Sub treeStructure_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles treeStructure.KeyPress
         If Not Loaded Then
             Exit Sub
@@ -713,9 +740,11 @@ Partial Public Class ctlStruktura
         ElseIf Asc(e.KeyChar) = 27 Then
             If treeStructure.SelectedNodes.Count > 0 Then
                 ' EndEdit(True) cancels the edit, so Esc drops the typed name. Enter (13) above
-                ' keeps it.
+                ' keeps it. As typing has already saved each change, the old name is written back.
+                Dim bylaEditace As Boolean = treeStructure.SelectedNodes(0).Cells("Nazev").IsInEditMode
                 treeStructure.SelectedNodes(0).Cells("Nazev").EndEdit(True)
                 treeStructure.SelectedNodes(0).Cells("Nazev").AllowEdit = AllowCellEdit.Disabled
+                If bylaEditace Then UlozitNazev(treeStructure.SelectedNodes(0))
             End If
         End If
     End Sub
@@ -741,9 +770,9 @@ Partial Public Class ctlStruktura
     End Sub
     Private Sub SearchNode()
         treeStructure.BeginUpdate()
-        ' Only the direct children of Nodes(1) are filtered. With ViewOtherCards on, Nodes(0) is
-        ' the other-cards node and Nodes(1) the goods root.
-        For Each n As UltraTreeNode In treeStructure.Nodes(1).Nodes
+        ' Only the direct children of the goods root ("-1_L0") are filtered. With ViewOtherCards
+        ' on, Nodes(0) is the other-cards node and Nodes(1) the goods root.
+        For Each n As UltraTreeNode In treeStructure.GetNodeByKey("-1_L0").Nodes
             ' The match ignores case through ToUpper. An empty search text matches every node, so
             ' clearing the box shows all of them again.
             If n.Cells("Nazev").Value.ToString.ToUpper.Contains(txtSearch.Text.ToUpper) Then
