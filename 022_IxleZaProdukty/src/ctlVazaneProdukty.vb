@@ -111,7 +111,7 @@ Public Class ctlVazaneProdukty
 
 
     Private Sub Add(ByVal Zbozi As Boolean)
-        Dim frm As Form
+        Dim frm As Form = Nothing
         Dim iID As Integer
         Try
             '// pokud přidáme, pak nejprve musíme získat nové ID pro tabulku, která se bude 
@@ -134,11 +134,13 @@ Public Class ctlVazaneProdukty
             End If
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
+        Finally
+            If frm IsNot Nothing Then frm.Dispose()
         End Try
     End Sub
 
     Private Sub Edit()
-        Dim frm As Form
+        Dim frm As Form = Nothing
         Try
             '// editovat můžeme pouze ty, co nejsou uzamčené...
             If Grd.SelectedID("Locked") = 0 Then
@@ -166,6 +168,8 @@ Public Class ctlVazaneProdukty
             End If
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
+        Finally
+            If frm IsNot Nothing Then frm.Dispose()
         End Try
     End Sub
 
@@ -310,7 +314,8 @@ Public Class ctlVazaneProdukty
                     Nacist()
 
             End Select
-        Catch
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
         End Try
     End Sub
 
