@@ -49,17 +49,16 @@ Public Class dr_DruhyNazev
 
     Private Sub dr_DruhyNazev_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         Try
-        Catch
             Me.TxtDruhyNazev.Focus()
+        Catch
 
         End Try
     End Sub
     Private Sub dr_DruhyNazev_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-
+            Me.TxtDruhyNazev.Focus()
 
         Catch
-            Me.TxtDruhyNazev.Focus()
         End Try
     End Sub
 End Class
