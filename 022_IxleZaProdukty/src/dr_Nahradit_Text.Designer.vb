@@ -185,7 +185,7 @@ Partial Class dr_Nahradit_Text
         '
         'dr_Nahradit_Text
         '
-        Me.AcceptButton = Me.BtnStorno
+        Me.AcceptButton = Me.BtnOK
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CancelButton = Me.BtnStorno
