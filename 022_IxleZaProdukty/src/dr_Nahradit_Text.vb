@@ -12,8 +12,8 @@ Public Class dr_Nahradit_Text
 #End Region
 #Region " Private Metody "
     Private Sub Ulozit()
+        Dim rs As New ADODB.Recordset
         Try
-            Dim rs As New ADODB.Recordset
             For Each Item As Integer In Items
                 ' Lock type 3 (optimistic) lets Update write back; the one Recordset is reopened
                 ' for each product.
@@ -32,6 +32,10 @@ Public Class dr_Nahradit_Text
             ' An error ends the loop: products already updated keep the new name, later ones are
             ' not touched.
             Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            If rs.State <> ADODB.ObjectStateEnum.adStateClosed Then
+                If rs.EditMode <> ADODB.EditModeEnum.adEditNone Then rs.CancelUpdate()
+                rs.Close()
+            End If
         End Try
     End Sub
 #End Region
@@ -54,8 +58,8 @@ Public Class dr_Nahradit_Text
 #Region " Events Form "
     Private Sub dr_DruhyNazev_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Try
-        Catch
             TxtNajit.Focus()
+        Catch
         End Try
     End Sub
     Private Sub dr_DruhyNazev_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
