@@ -161,8 +161,8 @@ Partial Public Class frmAddGroup_Fast
             nmKurz.Enabled = True
             nmCenaPevna.Enabled = True
             chkVypocetCen.Enabled = True
-            Me.nmMin.Enabled = True
-            Me.nmMax.Enabled = True
+            Me.nmMin.Enabled = AccessRightManager.OveritOpravneni(7805, False)
+            Me.nmMax.Enabled = Me.nmMin.Enabled
             If Loaded Then
                 ' An ID of 0 or below, such as after the picker is cancelled, leaves the supplier
                 ' list unchanged.
