@@ -252,7 +252,7 @@ Partial Public Class frmAddGroup_Fast
                 chkVypocetCenSkupiny.Enabled = IIf(CP.AutoCountEndPrice, False, True)
                 ' Setting Checked raises CheckedChanged, which calls this method again. The second
                 ' pass sees the same state and changes nothing further.
-                chkVypocetCenSkupiny.Checked = CP.AutoCountEndPrice
+                If CP.AutoCountEndPrice Then chkVypocetCenSkupiny.Checked = True
             Else
                 'záznam sa pridáva, nie opravuje
                 chkVypocetCenSkupiny.Enabled = True
@@ -477,7 +477,7 @@ Partial Public Class frmAddGroup_Fast
             AktualizaceMOCSkupiny()
 
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod())
         End Try
     End Sub
 End Class
