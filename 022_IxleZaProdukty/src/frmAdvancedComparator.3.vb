@@ -125,11 +125,11 @@ Partial Public Class frmAdvancedComparator
             Me.btnAddDodavatel.Enabled = True
         End If
 
+        Me.btnRemoveAllDodavatel.Enabled = (Me.lstDodavatele_Vybrani.Items.Count > 0)
+
         If Me.lstDodavatele_Vybrani.SelectedItems.Count = 0 Then
-            Me.btnRemoveAllDodavatel.Enabled = False
             Me.btnRemoveDodavatel.Enabled = False
         Else
-            Me.btnRemoveAllDodavatel.Enabled = True
             Me.btnRemoveDodavatel.Enabled = True
         End If
 
@@ -191,6 +191,7 @@ Partial Public Class frmAdvancedComparator
             Else
                 Me.cboProduktPodskupiny.Enabled = False
                 Me.chkOmezitSortiment.Enabled = False
+                Me.cboSortimenty.Enabled = False
 
                 Me.chkOmezitSortiment.Checked = False
             End If
