@@ -187,13 +187,13 @@ Partial Public Class frmAdvancedComparator
                    strQuery += "            LEFT JOIN "
                    ' Min and max are summed over every stock card of every product in the group,
                    ' optionally limited to one warehouse.
-                   strQuery += "            (SELECT Sum(isnull(Minimum_MJ,0.0)) as Minimum_MJ, Sum(isnull(Maximum_MJ,0.0)) as Maximum_MJ , ID_Skupina FROM (SELECT Minimum_MJ, Maximum_MJ, Produkty.ID as ID_Produkt, Produkty.ID_Parent as ID_Skupina FROM SKLAD_Karty with (nolock) JOIN (SELECT * FROM SKLAD_Produkty WHERE ID_Level=2) Produkty ON SKLAD_Karty.ID_Produkt = Produkty.ID " & IIf(chk_MinMax_OmezitSklad.Checked, " WHERE SKLAD_Karty.ID_Sklad=" & cboSkladMinMax.SelectedItem.DataValue & " ", "") & ") MinMax_Skupiny GROUP BY ID_Skupina) MinMax_Skupiny "
+                   strQuery += "            (SELECT Sum(isnull(Minimum_MJ,0.0)) as Minimum_MJ, Sum(isnull(Maximum_MJ,0.0)) as Maximum_MJ , ID_Skupina FROM (SELECT Minimum_MJ, Maximum_MJ, Produkty.ID as ID_Produkt, Produkty.ID_Parent as ID_Skupina FROM SKLAD_Karty with (nolock) JOIN (SELECT * FROM SKLAD_Produkty WHERE ID_Level=2) Produkty ON SKLAD_Karty.ID_Produkt = Produkty.ID " & If(chk_MinMax_OmezitSklad.Checked, " WHERE SKLAD_Karty.ID_Sklad=" & cboSkladMinMax.SelectedItem.DataValue & " ", "") & ") MinMax_Skupiny GROUP BY ID_Skupina) MinMax_Skupiny "
                    strQuery += "            ON Skupiny.ID=MinMax_Skupiny.ID_Skupina "
                End If
                'Join Zustatek
                If chkStavySkladu.Checked Then
                    strQuery += "            LEFT JOIN "
-                   strQuery += "            (SELECT Sum(isnull(MJ_FIFO,0.0)) as Zustatek , ID_Skupina FROM (SELECT MJ_FIFO , Produkty.ID as ID_Produkt, Produkty.ID_Parent as ID_Skupina FROM SKLAD_Karty with (nolock) JOIN (SELECT * FROM SKLAD_Produkty WHERE ID_Level=2) Produkty ON SKLAD_Karty.ID_Produkt = Produkty.ID " & IIf(chkStavySkladu_OmezitNaSklad.Checked, " WHERE SKLAD_Karty.ID_Sklad=" & cboSkladZustatky.SelectedItem.DataValue & " ", "") & ") Zustatek_Skupiny GROUP BY ID_Skupina) Zustatek_Skupiny "
+                   strQuery += "            (SELECT Sum(isnull(MJ_FIFO,0.0)) as Zustatek , ID_Skupina FROM (SELECT MJ_FIFO , Produkty.ID as ID_Produkt, Produkty.ID_Parent as ID_Skupina FROM SKLAD_Karty with (nolock) JOIN (SELECT * FROM SKLAD_Produkty WHERE ID_Level=2) Produkty ON SKLAD_Karty.ID_Produkt = Produkty.ID " & If(chkStavySkladu_OmezitNaSklad.Checked, " WHERE SKLAD_Karty.ID_Sklad=" & cboSkladZustatky.SelectedItem.DataValue & " ", "") & ") Zustatek_Skupiny GROUP BY ID_Skupina) Zustatek_Skupiny "
                    strQuery += "            ON Skupiny.ID=Zustatek_Skupiny.ID_Skupina "
                End If
 
@@ -201,7 +201,7 @@ Partial Public Class frmAdvancedComparator
                If chkMinMax.Checked And OptMinMax_Vse.Checked Then
                    For i As Integer = 1 To iDodavatele.Count
                        strQuery += "            LEFT JOIN "
-                       strQuery += "            (SELECT Sum(isnull(Minimum_MJ,0.0)) as Minimum_MJ, Sum(isnull(Maximum_MJ,0.0)) as Maximum_MJ , ID_Produkt FROM (SELECT Minimum_MJ, Maximum_MJ, ID_Produkt FROM SKLAD_Karty with (nolock) " & IIf(chk_MinMax_OmezitSklad.Checked, " WHERE SKLAD_Karty.ID_Sklad=" & cboSkladMinMax.SelectedItem.DataValue & " ", "") & ") MinMax_Produkty GROUP BY ID_Produkt) MinMax_Produkty_" & iDodavatele(i) & " "
+                       strQuery += "            (SELECT Sum(isnull(Minimum_MJ,0.0)) as Minimum_MJ, Sum(isnull(Maximum_MJ,0.0)) as Maximum_MJ , ID_Produkt FROM (SELECT Minimum_MJ, Maximum_MJ, ID_Produkt FROM SKLAD_Karty with (nolock) " & If(chk_MinMax_OmezitSklad.Checked, " WHERE SKLAD_Karty.ID_Sklad=" & cboSkladMinMax.SelectedItem.DataValue & " ", "") & ") MinMax_Produkty GROUP BY ID_Produkt) MinMax_Produkty_" & iDodavatele(i) & " "
                        strQuery += "            ON Produkty_" & iDodavatele(i) & ".ID=MinMax_Produkty_" & iDodavatele(i) & ".ID_Produkt "
                    Next
                End If
@@ -210,7 +210,7 @@ Partial Public Class frmAdvancedComparator
                If chkStavySkladu.Checked And optStavySkladu_Vse.Checked Then
                    For i As Integer = 1 To iDodavatele.Count
                        strQuery += "            LEFT JOIN "
-                       strQuery += "            (SELECT Sum(isnull(MJ_FIFO,0.0)) as Zustatek, ID_Produkt FROM (SELECT MJ_FIFO, ID_Produkt FROM SKLAD_Karty with (nolock) " & IIf(chkStavySkladu_OmezitNaSklad.Checked, " WHERE SKLAD_Karty.ID_Sklad=" & cboSkladZustatky.SelectedItem.DataValue & " ", "") & ") Zustatek_Produkty GROUP BY ID_Produkt) Zustatek_Produkty_" & iDodavatele(i) & " "
+                       strQuery += "            (SELECT Sum(isnull(MJ_FIFO,0.0)) as Zustatek, ID_Produkt FROM (SELECT MJ_FIFO, ID_Produkt FROM SKLAD_Karty with (nolock) " & If(chkStavySkladu_OmezitNaSklad.Checked, " WHERE SKLAD_Karty.ID_Sklad=" & cboSkladZustatky.SelectedItem.DataValue & " ", "") & ") Zustatek_Produkty GROUP BY ID_Produkt) Zustatek_Produkty_" & iDodavatele(i) & " "
                        strQuery += "            ON Produkty_" & iDodavatele(i) & ".ID=Zustatek_Produkty_" & iDodavatele(i) & ".ID_Produkt "
                    Next
                End If
@@ -232,7 +232,7 @@ Partial Public Class frmAdvancedComparator
                    strQuery += "                DOKLADY_Polozky.ID_Produkt "
                    ' Dates go in as dd.MM.yyyy text literals, so the server has to read them day
                    ' first. Only dispatch kinds with Statistiky=1 are counted.
-                   strQuery += "        FROM    (SELECT * FROM DOKLADY_Prijemky with (nolock) WHERE Datum>='" & Format(DatumOd, "dd.MM.yyyy") & " 00:00:01' AND Datum <='" & Format(DatumDo, "dd.MM.yyyy") & " 23:59:59' AND ID_Typ=2 " & IIf(IDStredisko > 0, "AND ID_Stredisko=" & IDStredisko, "") & " " & IIf(IDSklad > 0, "AND ID_Sklad=" & IDSklad, "") & ") DOKLADY_Prijemky "
+                   strQuery += "        FROM    (SELECT * FROM DOKLADY_Prijemky with (nolock) WHERE Datum>='" & Format(DatumOd, "dd.MM.yyyy") & " 00:00:00' AND Datum <='" & Format(DatumDo, "dd.MM.yyyy") & " 23:59:59' AND ID_Typ=2 " & IIf(IDStredisko > 0, "AND ID_Stredisko=" & IDStredisko, "") & " " & IIf(IDSklad > 0, "AND ID_Sklad=" & IDSklad, "") & ") DOKLADY_Prijemky "
                    strQuery += "                JOIN   "
                    strQuery += "                (SELECT ID FROM DOKLADY_CIS_Druh_Vydeje with (nolock)  WHERE Statistiky=1) DruhyVydeje "
                    strQuery += "                ON DOKLADY_Prijemky.ID_DruhVydeje=DruhyVydeje.ID "
@@ -251,7 +251,7 @@ Partial Public Class frmAdvancedComparator
                strQuery += "        (SELECT Count(DOKLADY_Prijemky.ID) as Pocet , "
                strQuery += "                Sum(DOKLADY_Polozky.Mnozstvi) as Mnozstvi, "
                strQuery += "                DOKLADY_Polozky.ID_Skupina "
-               strQuery += "        FROM    (SELECT * FROM DOKLADY_Prijemky with (nolock) WHERE Datum>='" & Format(DatumOd, "dd.MM.yyyy") & " 00:00:01' AND Datum <='" & Format(DatumDo, "dd.MM.yyyy") & " 23:59:59' AND ID_Typ=2 " & IIf(IDStredisko > 0, "AND ID_Stredisko=" & IDStredisko, "") & " " & IIf(IDSklad > 0, "AND ID_Sklad=" & IDSklad, "") & ") DOKLADY_Prijemky "
+               strQuery += "        FROM    (SELECT * FROM DOKLADY_Prijemky with (nolock) WHERE Datum>='" & Format(DatumOd, "dd.MM.yyyy") & " 00:00:00' AND Datum <='" & Format(DatumDo, "dd.MM.yyyy") & " 23:59:59' AND ID_Typ=2 " & IIf(IDStredisko > 0, "AND ID_Stredisko=" & IDStredisko, "") & " " & IIf(IDSklad > 0, "AND ID_Sklad=" & IDSklad, "") & ") DOKLADY_Prijemky "
                strQuery += "                JOIN   "
                strQuery += "                (SELECT ID FROM DOKLADY_CIS_Druh_Vydeje with (nolock)  WHERE Statistiky=1) DruhyVydeje "
                strQuery += "                ON DOKLADY_Prijemky.ID_DruhVydeje=DruhyVydeje.ID "
