@@ -92,7 +92,6 @@ Partial Public Class frmAdvancedComparator
             End If
 
         End If
-        bgtest.Dispose()
     End Sub
 
     ''' <summary>
@@ -107,6 +106,10 @@ Partial Public Class frmAdvancedComparator
             If Not bgtest Is Nothing AndAlso bgtest.IsWorking Then
                 Ixleza.Controls.UI.MsgboxTranslated("Právě se zpracovává jiný požadavek. Před zahájením dalšího požadavku je potřeba ukončit aktuální nebo počkat na jeho dokončení.", MsgBoxStyle.Information, Nothing, "")
                 Return
+            End If
+
+            If Not bgtest Is Nothing Then
+                bgtest.Dispose()
             End If
 
             bgtest = New LocalProcess(GetQuery, 9000000, LocalProcess.ResultTypes.DataTable, True, True, ProcessExpensiveLevels.Moderate, "Advanced Comparator")
