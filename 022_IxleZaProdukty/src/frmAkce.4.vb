@@ -123,6 +123,7 @@ Partial Public Class frmAkce
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
+            Me.DialogResult = Windows.Forms.DialogResult.None
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
@@ -160,7 +161,11 @@ Partial Public Class frmAkce
             Case DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
-                    Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.Events.userACTION_OK_Akce_Produkty)
+                    If Me.DialogResult = DialogResult.OK Then
+                        Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.Events.userACTION_OK_Akce_Produkty)
+                    Else
+                        e.Cancel = True
+                    End If
                 Else
                     ' Resetting to None and cancelling the close keeps the form open with the
                     ' user's input, so the caller does not receive OK for data that was never
@@ -240,9 +245,9 @@ Partial Public Class frmAkce
                     End If
                     chkShow_SliderContent.Enabled = True
                     chkShow_AtRightBanners.Enabled = True
-                    ' chkDoNotShowRightSideIfMainPage is disabled for every type here. Only
-                    ' checking chkShow_AtRightBanners enables it.
-                    chkDoNotShowRightSideIfMainPage.Enabled = False
+                    ' chkDoNotShowRightSideIfMainPage is enabled only while
+                    ' chkShow_AtRightBanners is checked.
+                    chkDoNotShowRightSideIfMainPage.Enabled = chkShow_AtRightBanners.Checked
                 Case 3
                     TxtPopis.Enabled = False
                     chkShow_WelcomePage.Enabled = True
@@ -252,7 +257,7 @@ Partial Public Class frmAkce
                     rbShowProds.Enabled = False
                     chkShow_SliderContent.Enabled = True
                     chkShow_AtRightBanners.Enabled = True
-                    chkDoNotShowRightSideIfMainPage.Enabled = False
+                    chkDoNotShowRightSideIfMainPage.Enabled = chkShow_AtRightBanners.Checked
             End Select
 
         End If
@@ -335,6 +340,7 @@ Partial Public Class frmAkce
                     ' The banner is scaled down to 1000 wide with its aspect ratio kept. Images up
                     ' to 1000 wide are kept as loaded.
                     picbox_Image.Image = ResizeImage(img, 1000, 0, True)
+                    If picbox_Image.Image IsNot img Then img.Dispose()
                     ' Tag holds the file extension without its dot, and Ulozit stores it with the
                     ' image.
                     picbox_Image.Tag = New FileInfo(openFileDialog.FileName).Extension.ToString.Replace(".", "")
@@ -361,6 +367,7 @@ Partial Public Class frmAkce
                     Dim img = System.Drawing.Image.FromFile(openFileDialog.FileName)
                     ' The small banner uses the same 1000-wide limit as the large banner.
                     picbox_smallimage.Image = ResizeImage(img, 1000, 0, True)
+                    If picbox_smallimage.Image IsNot img Then img.Dispose()
                     picbox_smallimage.Tag = New FileInfo(openFileDialog.FileName).Extension.ToString.Replace(".", "")
 
                 End If
@@ -383,6 +390,7 @@ Partial Public Class frmAkce
                     Dim img = System.Drawing.Image.FromFile(openFileDialog.FileName)
                     ' The slider takes both sides, so a larger image is forced to 707x300.
                     picbox_slider.Image = ResizeImage(img, 707, 300, True)
+                    If picbox_slider.Image IsNot img Then img.Dispose()
                     picbox_slider.Tag = New FileInfo(openFileDialog.FileName).Extension.ToString.Replace(".", "")
 
                 End If
