@@ -95,7 +95,7 @@ Partial Public Class frmAkce
 				"FROM" &
 				"		    SHOP_Menu m  LEFT JOIN     SHOP_PAGES p ON m.IDPage = p.ID  " &
 				"WHERE" &
-				"		    m.IDMenuCategory = 1 AND ((p.Seo != '' AND p.Seo IS NOT NULL) OR (m.IDPage = -1 OR m.IDPage IS NOT NULL OR m.IDPage = 0))  " &
+				"		    m.IDMenuCategory = 1 AND ((p.Seo != '' AND p.Seo IS NOT NULL) OR (m.IDPage = -1 OR m.IDPage IS NULL OR m.IDPage = 0))  " &
 				"ORDER BY" &
 				"	    m.OrderIndex "
 
