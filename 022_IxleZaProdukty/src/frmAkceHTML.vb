@@ -210,7 +210,8 @@ Public Class frmAkceHTML
 
             Return Nothing
 
-        Catch
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
             Return Nothing
         Finally
             Database.Close(Rs, SqlC)
