@@ -104,8 +104,6 @@ Public Class frmEditGroupEndPrice
         Me.lblMena1.Text = Mena
         Me.lblMena2.Text = Mena
         Me.lblMena3.Text = Mena
-        Me.lblMena4.Text = Mena
-        Me.lblMena5.Text = Mena
         NacistZmenoveInformace()
         Set_Tlacitka()
     End Sub
