@@ -28,7 +28,7 @@ Public Class frmExportIntrastat
 & "WHERE				SKLAD_CIS_ProduktoveSkupiny.ID_Level=2 AND  " _
 & "							Skupiny.ID_Level=1 AND " _
 & "							Skupiny.ID is not null " _
-& "ORDER BY			SKLAD_CIS_ProduktoveSkupiny.Nazev "
+& "ORDER BY			Skupina, Podskupina "
 
 
         IxleZaGrid1.LoadData(strSQL, True)
