@@ -187,7 +187,7 @@ Public Class frmHTMLPopis
         Public Sub New(ByVal _NewFullPath As String, ByVal _Status As ResponseStatus)
             Me.iNewFullPath = _NewFullPath
             If Trim(Me.iNewFullPath).Length > 0 Then
-                Me.iNewFullURLPath = "file:///" & Replace(_NewFullPath, "\", "/")
+                Me.iNewFullURLPath = New System.Uri(_NewFullPath).AbsoluteUri
             Else
                 Me.iNewFullURLPath = ""
             End If
@@ -222,11 +222,11 @@ Public Class frmHTMLPopis
                 Dim iFileToBytes As New Core.IO.Files.File
                 Dim iFileByte As Byte() = Me.GetImagesBytesFromDB(FileNameURL)
                 ' Nothing means no row was found, or the query failed, because
-                ' GetImagesBytesFromDB swallows errors.
+                ' GetImagesBytesFromDB reports its errors itself.
                 If Not iFileByte Is Nothing Then
-                    ' The exported file keeps the last segment of the original URI's escaped
-                    ' AbsolutePath. A space in the name therefore arrives as %20.
-                    Dim FullPath As String = iFileToBytes.ExportToDisc(iFileByte, Me.iTemporaryFolder, Me.GetFileNameFromURI(newURI))
+                    ' The exported file keeps the unescaped last segment of the original URI's
+                    ' AbsolutePath. A space in the name therefore stays a space.
+                    Dim FullPath As String = iFileToBytes.ExportToDisc(iFileByte, Me.iTemporaryFolder, System.Uri.UnescapeDataString(Me.GetFileNameFromURI(newURI)))
                     Return New ImageInfoResponse(FullPath, ImageInfoResponse.ResponseStatus.ImageCreated)
                 Else
                     Return New ImageInfoResponse("", ImageInfoResponse.ResponseStatus.ImageNotFoundInDatabase)
@@ -276,7 +276,8 @@ Public Class frmHTMLPopis
                 Return Nothing
             End If
 
-        Catch
+        Catch ex As Exception
+            HandleErr(ex, MethodBase.GetCurrentMethod)
             Return Nothing
         Finally
             Database.Close(ODBReader, OCmd)
