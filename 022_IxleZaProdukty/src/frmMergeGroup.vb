@@ -142,10 +142,10 @@ Public Class frmMergeGroup
 
             'Sloučení 
             For Each DeleteID As Integer In IDs
-                ' The item's icon shows the result of the last merge in its group only.
+                ' The item's icon shows a warning if any merge in its group failed.
                 If Core.NETCore.Produkty.Slucovani.SloucitSkupiny(IgnoredID, DeleteID, Me.chkUcto.Checked, False, Me.chkLocations.Checked) = False Then
                     Me.lstKarty.CheckedItems(i).Appearance = APOK_Warn
-                Else
+                ElseIf Me.lstKarty.CheckedItems(i).Appearance IsNot APOK_Warn Then
                     Me.lstKarty.CheckedItems(i).Appearance = APOK_OK
                 End If
             Next
@@ -164,8 +164,8 @@ Public Class frmMergeGroup
 
 
         Try
-            ' This query does not filter on ID_Level, so it can return cards outside level 1.
-            Cmd.CommandText = "SELECT ID FROM SKLAD_Produkty with (nolock) WHERE Kod_Zbozi=@Kod AND TecDoc_BrandName=@Znacka AND ID!=@IgnoredID"
+            ' This query filters on ID_Level, so it returns only cards on level 1.
+            Cmd.CommandText = "SELECT ID FROM SKLAD_Produkty with (nolock) WHERE Kod_Zbozi=@Kod AND TecDoc_BrandName=@Znacka AND ID!=@IgnoredID AND ID_Level=1"
             Cmd.Parameters.AddWithValue("@Kod", If(Kod, ""))
             Cmd.Parameters.AddWithValue("@Znacka", If(Znacka, ""))
             Cmd.Parameters.AddWithValue("@IgnoredID", IgnoredID)
