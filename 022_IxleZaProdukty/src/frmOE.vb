@@ -55,6 +55,7 @@ Public Class frmOE
 
         Catch ex As Exception
             Call UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
+            Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         Finally
             Database.Close(cmd)
@@ -70,12 +71,14 @@ Public Class frmOE
                 cmd.CommandText = "DELETE FROM SKLAD_Produkty_OE WHERE ID=" & ID
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
+                Call UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
             Finally
                 Database.Close(cmd)
             End Try
         ElseIf Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If Verify() Then
                 Ulozit()
+                If Me.DialogResult = Windows.Forms.DialogResult.None Then e.Cancel = True
             Else
                 ' Cancelling the close and clearing the result keeps the dialog open until the
                 ' user enters a number or cancels.
