@@ -95,6 +95,7 @@ Public Class frmObrazky
             Case "ExportImages"
                 Dim Frm As New Export_Obrazky(IxleZaGrid1.Rows.Count, IxleZaGrid1.SelectedIDs)
                 Frm.ShowDialog()
+                Frm.Dispose()
             Case "Import"
                 Dim Frm As New Import_Obrazky()
                 FormManager.Show(Frm, Me)
@@ -152,7 +153,9 @@ Public Class frmObrazky
     Private Sub ShowPreview()
         ' An ID of 0 or below counts as no selection and clears the preview and info text.
         If IxleZaGrid1.SelectedID > 0 Then
+            Dim oldImage As Image = Me.imgPreview.Image
             Me.imgPreview.Image = Core.Images.BinaryImagesProducts.GetImage(IxleZaGrid1.SelectedID)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
             Me.lblImageInfo.Text = "Velikost: " & ReformatBytes(Core.Images.BinaryImagesProducts.ImageSize(IxleZaGrid1.SelectedID)) & vbNewLine & _
                 IxleZaGrid1.SelectedValue("Obrazek_Nazev") & "." & _
