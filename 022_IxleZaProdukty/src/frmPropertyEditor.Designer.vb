@@ -104,7 +104,7 @@ Partial Class frmPropertyEditor
         Me.Grd.ApprovingVisibleFields = CType(resources.GetObject("Grd.ApprovingVisibleFields"), System.Collections.Generic.List(Of String))
         Me.Grd.AutoTranslate = True
         Me.Grd.CommandTimeout = 600000
-        Me.UltraToolbarsManager1.SetContextMenuUltra(Me.Grd, "PopupMenuTool1")
+        Me.UltraToolbarsManager1.SetContextMenuUltra(Me.Grd, "mnOptions")
         Me.Grd.Cursor = System.Windows.Forms.Cursors.Default
         Me.Grd.DefaultPageSize = 10000
         Me.Grd.Dock = System.Windows.Forms.DockStyle.Fill
