@@ -132,6 +132,7 @@ Public Class frmPropertyEditor
         Finally
             NETCore.Database.Close(SqlCommand)
         End Try
+        Nacist(Grd.SelectedID)
     End Sub
 
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
