@@ -83,6 +83,8 @@ Public Class frmStruktura
                 UltraToolbarsManager1.Tools("SetLocked").SharedProps.Enabled = True
                 UltraToolbarsManager1.Tools("SetUnLocked").SharedProps.Enabled = True
             ElseIf Grd.Selected.Rows.Count > 1 Then
+                UltraToolbarsManager1.Tools("Edit").SharedProps.Enabled = False
+                UltraToolbarsManager1.Tools("AddSubgroup").SharedProps.Enabled = False
                 If Grd.Selected.Rows(0).IsDataRow Then
                     UltraToolbarsManager1.Tools("Delete").SharedProps.Enabled = True
                 Else
@@ -828,7 +830,7 @@ Public Class frmStruktura
     Private Sub AddSubgroup()
         ' Grd.SelectedID becomes the parent group. The tool is enabled only when a single band 0
         ' row is selected.
-        Dim r As New frmStrukturaPodskupina(Core.NETCore.Database.NewID("SKLAD_CIS_ProduktoveSkupiny"), Grd.SelectedID, Ixleza.Controls.Enums.OpenModeList.EDIT)
+        Dim r As New frmStrukturaPodskupina(Core.NETCore.Database.NewID("SKLAD_CIS_ProduktoveSkupiny"), Grd.SelectedID, Ixleza.Controls.Enums.OpenModeList.NEW)
         If r.ShowDialog = DialogResult.OK Then
             Me.Nacist()
         End If
