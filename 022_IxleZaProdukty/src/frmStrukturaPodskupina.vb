@@ -116,8 +116,10 @@ Public Class frmStrukturaPodskupina
             Exit Sub
         End If
 
-        If Core.NETCore.Produkty.Struktura.ExistsPodskupina(Me.txtNazev.Text, CInt(Me.CboSkupina.SelectedItem.DataValue), Me.iID) = True Then
+        ' The lookup is in the group the subgroup is saved under, as a new subgroup's combo shows none.
+        If Core.NETCore.Produkty.Struktura.ExistsPodskupina(Me.txtNazev.Text, Me.iIDParent, Me.iID) = True Then
             Ixleza.Controls.UI.MsgboxTranslated(Ixleza.Controls.TSaver.LoadObject(Me, "ValidMsg2", "Taková podskupina již existuje."), MsgBoxStyle.Information, Nothing, "")
+            Valid = False
         End If
 
     End Sub
