@@ -113,12 +113,12 @@ Public Class frmStrukturaSkupina
     End Sub
 
     Private Sub frmStrukturaPodskupina_OnValidateForm(ByRef Valid As Boolean) Handles Me.OnValidateForm
-        ' Only an empty name fails here. A name of spaces passes.
+        ' An empty name or the name of another group fails here. A name of spaces passes.
         If txtNazev.Text.Length = 0 Then
             Ixleza.Controls.UI.MsgboxTranslated(Ixleza.Controls.TSaver.LoadObject(Me, "ValidMsg1", "Není zadán název skupiny"), MsgBoxStyle.Information, Nothing, "")
             Valid = False
         Else
-            If Core.NETCore.Produkty.Struktura.ExistsSkupina(txtNazev.Text, iID) Then Ixleza.Controls.UI.MsgboxTranslated(Ixleza.Controls.TSaver.LoadObject(Me, "ValidMsg2", "Taková skupina již existuje."), MsgBoxStyle.Information, Nothing, "")
+            If Core.NETCore.Produkty.Struktura.ExistsSkupina(txtNazev.Text, iID) Then Ixleza.Controls.UI.MsgboxTranslated(Ixleza.Controls.TSaver.LoadObject(Me, "ValidMsg2", "Taková skupina již existuje."), MsgBoxStyle.Information, Nothing, "") : Valid = False
         End If
     End Sub
 
