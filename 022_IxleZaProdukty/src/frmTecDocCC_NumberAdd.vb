@@ -10,6 +10,7 @@ Public Class frmTecDocCC_NumberAdd
     Private iID As Integer = -1
     Private iIDSkupina As Integer = -1
     Private iAddNewMode As Boolean = False
+    Private bSaveFailed As Boolean = False
 
     ''' <summary>
     ''' The row with ID must already exist. LoadForm reads it and SaveForm only updates it, so a
@@ -70,6 +71,7 @@ Public Class frmTecDocCC_NumberAdd
 
     Public Sub SaveForm() Implements Core.NETCore.UserInterface.IEditForm.SaveForm
         Dim comm As New SqlCommand
+        bSaveFailed = True
 
         Try
             comm = New SqlCommand("UPDATE SKLAD_Produkty_TecDocCCNumbers SET " & _
@@ -90,6 +92,7 @@ Public Class frmTecDocCC_NumberAdd
             comm.Parameters.AddWithValue("@TecDocBrandID", Val(txtTecDocBrandID.Text))
             comm.Parameters.AddWithValue("@TecDocBrandName", txtTecDocBrand.Text)
             comm.ExecuteNonQuery()
+            bSaveFailed = False
         Catch ex As System.Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
@@ -127,13 +130,14 @@ Public Class frmTecDocCC_NumberAdd
 
     ''' <summary>
     ''' Saving happens here rather than in the OK click, so every way of closing passes through one
-    ''' check. An invalid OK keeps the dialog open. Any other result, including Esc or the title-bar
-    ''' close, deletes the record when it was opened as new.
+    ''' check. An invalid OK or a failed save keeps the dialog open. Any other result, including Esc
+    ''' or the title-bar close, deletes the record when it was opened as new.
     ''' </summary>
     Private Sub frmTecDocCC_NumberAdd_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 SaveForm()
+                If bSaveFailed Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
