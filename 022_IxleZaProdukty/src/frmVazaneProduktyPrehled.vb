@@ -267,8 +267,8 @@ Public Class frmVazaneProduktyPrehled
     End Sub
 
     ''' <summary>
-    ''' Keys match the tool keys set in the designer. Exceptions are swallowed, so Export failures
-    ''' are not reported. Edit and Delete report their own errors.
+    ''' Keys match the tool keys set in the designer. Other exceptions, such as Export failures,
+    ''' are reported here. Edit and Delete report their own errors.
     ''' </summary>
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
         Try
@@ -287,6 +287,7 @@ Public Class frmVazaneProduktyPrehled
                     Nacist()
             End Select
         Catch e2 As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(e2, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
     End Sub
 
