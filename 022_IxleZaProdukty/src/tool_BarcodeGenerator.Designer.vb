@@ -207,8 +207,8 @@ Partial Class tool_BarCodeGenerator
         Me.nmCisloOd.FormatString = "0"
         Me.nmCisloOd.IsCurrencyEditor = False
         Me.nmCisloOd.Location = New System.Drawing.Point(182, 93)
-        Me.nmCisloOd.MaskInput = "nnn"
-        Me.nmCisloOd.MaxValue = New Decimal(New Integer() {15, 0, 0, 0})
+        Me.nmCisloOd.MaskInput = "nnnnnnn"
+        Me.nmCisloOd.MaxValue = New Decimal(New Integer() {10000000, 0, 0, 0})
         Me.nmCisloOd.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.nmCisloOd.Name = "nmCisloOd"
         Me.nmCisloOd.NumericType = CType(1, Infragistics.Win.UltraWinEditors.NumericType)
