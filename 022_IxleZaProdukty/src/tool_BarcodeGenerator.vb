@@ -41,7 +41,7 @@ Public Class tool_BarCodeGenerator
         For x = nmCisloOd.Value To nmCisloDo.Value
             Cislo = TxtPrefix.Text & UtilsNumeric.FormatLong(x, nm_PocetMist.Value)
 
-            TestExist(Cislo)
+            If Not TestExist(Cislo) Then Add(Cislo, String.Empty)
 
             ' Reported before Count is incremented, so the first step shows 0 of EACount.
             MainForm.GetNew.RaiseProgress(EACount, Count, "Generování skladových čísel")
@@ -58,14 +58,16 @@ Public Class tool_BarCodeGenerator
     ''' counts as existing.
     ''' </summary>
     Private Function TestExist(ByVal Cislo As String) As Boolean
+        Dim rc As New ADODB.Recordset
         Try
-            Dim rc As New ADODB.Recordset
             ' Single quotes are doubled so the code stays one SQL string literal.
             rc.Open("SELECT * from SKLAD_Produkty where Kod_Zbozi like '" & Replace(Trim(Cislo), "'", "''") & "' ", CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If Not rc.EOF Then Return True 'Existuje
             Return False
         Catch
             Return True
+        Finally
+            If rc.State <> ADODB.ObjectStateEnum.adStateClosed Then rc.Close()
         End Try
     End Function
 
