@@ -243,7 +243,7 @@ Partial Public Class PCL
                             ' The counter is raised before logging, so the message names the
                             ' attempt about to start: after the first failure it reads 2 of 5.
                             iProtocol &= "Příprava spojení s webovou službou...Neúspěšný pokus " & failCount & " z 5 - (prodleva opakování 15 sec.)" & vbNewLine
-                            If WS IsNot Nothing Then WS.Close()
+                            If WS IsNot Nothing Then WS.Abort()
                             Threading.Thread.Sleep(15 * 1000)
                         Else
                             Throw ex
@@ -458,7 +458,7 @@ Partial Public Class PCL
                             ' fully receivable path. The partial-receipt cases below keep the
                             ' original warehouse.
                             If DeliveryNote.Value < 0 And Me.Configuration.ImportNegativeIDSklad > 0 Then
-                                CSI.IDSklad = Me.Configuration.ImportNegativeIDSklad
+                                CSI = New Core.CurrentConnection.CurrentSessionInfo(CSI.IDStredisko, Me.Configuration.ImportNegativeIDSklad)
                             End If
 
                             If Core.NETCore.Doklady.Prijate.Doklad.NaskladnitDoklad(CSI, DadList, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Multi, CSI.IDSklad, CSI.IDStredisko, True, Configuration.ErrorBehavior, Configuration.UpdateBuyPrice, Configuration.UpdateSellPrice) Then
@@ -869,7 +869,7 @@ Partial Public Class PCL
                                 End If
                             Else
                                 PunitPrice = Core.NETCore.Database.cSysnum(CStr(dli.Price))
-                                PtotalPrice = Core.NETCore.Database.cSysnum(CStr(dli.Price)) * Core.NETCore.Database.cSysnum(CStr(dli.QuantityCollected))
+                                PtotalPrice = Core.NETCore.Database.cSysnum(CStr(dli.Price)) * Core.NETCore.Database.cSysnum(CStr(dli.QuantityOrdered))
                                 Dim DLItem As New InterfaceDefinition.RALMETECInformation.DeliveryNoteItem(-1, 1, -1, -1, dli.PartNumber, dli.PartNumber, "", CDbl(dli.QuantityOrdered), 0, PunitPrice, PunitPrice, PtotalPrice, PtotalPrice, PtotalPrice, CStr(Core.NETCore.Database.cSysnum(CStr(dli.QuantityOrdered))), "", "", 0, "", "")
                                 DLH.Items.Add(Guid.NewGuid.ToString, DLItem)
 
@@ -1805,7 +1805,7 @@ Partial Public Class PCL
 
                         If Core.NETCore.Doklady.Prijate.Doklad.LzePrjmoutNaSklad(facList) Then
                             If Invoice.Value < 0 And Me.Configuration.ImportNegativeIDSklad > 0 Then
-                                CSI.IDSklad = Me.Configuration.ImportNegativeIDSklad
+                                CSI = New Core.CurrentConnection.CurrentSessionInfo(CSI.IDStredisko, Me.Configuration.ImportNegativeIDSklad)
                             End If
 
                             If Core.NETCore.Doklady.Prijate.Doklad.NaskladnitDoklad(CSI, facList, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.JednoZobrazeni, CSI.IDSklad, CSI.IDStredisko, True, Configuration.ErrorBehavior, Configuration.UpdateBuyPrice, Configuration.UpdateSellPrice) Then
