@@ -87,7 +87,7 @@ Public Class EDIFullTransfer
     ''' <summary>
     ''' Order of steps: connect, insert one order, turn its supplier orders into delivery notes,
     ''' download them, then book each as a received note. Each step's result gates the next, and the
-    ''' client is closed in Finally on every exit path.
+    ''' client is closed (aborted when faulted) in Finally on every exit path.
     ''' </summary>
     Private Sub SendFULLEDIRequest()
         ClearLog()
@@ -195,7 +195,9 @@ Public Class EDIFullTransfer
         Catch ex As Exception
             AddLog(String.Concat("EDI FULL TRANSPORT ERROR: ", ex.Message.ToString, ControlChars.NewLine), 100, LogItemType._FinishError)
         Finally
-            If WS IsNot Nothing Then WS.Close()
+            If WS IsNot Nothing Then
+                If WS.State = System.ServiceModel.CommunicationState.Faulted Then WS.Abort() Else WS.Close()
+            End If
         End Try
 
 
