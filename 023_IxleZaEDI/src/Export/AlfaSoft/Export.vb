@@ -7,6 +7,7 @@ Public Class Export
    Public Shared Function ExportToCSV(ByVal IDStredisko As Integer, ByVal DatumOd As Date, ByVal DatumDo As Date, ByVal File As String) As ExportResponse
       Dim SQL As New SqlCommand
       Dim reader As SqlDataReader = Nothing
+      Dim sw As StreamWriter = Nothing
       Try
 
          ' Each VAT rate gets its own join on DOKLADY_DPH, so a document with no row at a rate
@@ -68,7 +69,7 @@ Public Class Export
 
          ' False overwrites any existing file. Encoding.UTF8 also writes a byte order mark at the
          ' start.
-         Dim sw As New StreamWriter(File, False, System.Text.Encoding.UTF8)
+         sw = New StreamWriter(File, False, System.Text.Encoding.UTF8)
          Dim Radek As String = "ID;Typ;CisloDokladu;Datum;DatumSplatnost;DUZP;ODB_Nazev;ODB_Ulice;ODB_Mesto;ODB_Psc;ODB_Stat;ODB_ICO;ODB_DIC;PRJ_Nazev;PRJ_Ulice;PRJ_Mesto;PRJ_Psc;Vsymbol;CastkaNakup;CastkaZaklad;CastkaCelkem;CastkaZaokrouhleni;DPH_ZZ;DPH_ZD;DPH_SZ;DPH_SD;DPH_OZ;CastkaUhrazeno;Mena;Kurz;MenaCizi;CastkaCizi;FormaUhrady"
          sw.WriteLine(Radek)
          SQL.Connection = Core.NETCore.Database.Connection
@@ -94,8 +95,9 @@ Public Class Export
          ' instead of being thrown.
          Return New IxleZa.EDI.Export.Export.ExportResponse(False, ex.ToString())
       Finally
-         ' Runs on success and on failure, so the reader and the command are always closed.
+         ' Runs on success and on failure, so the reader, the command and the file are always closed.
          Core.NETCore.Database.Close(reader, SQL)
+         If sw IsNot Nothing Then sw.Close()
       End Try
    End Function
    Public Shared Function RemoveVBCRLF(ByVal input As String) As String
