@@ -56,6 +56,7 @@ Namespace Export.Caesar
                  Optional ByVal DokladDo As String = ""
                  ) As Global.IxleZa.EDI.Export.Export.ExportResponse
             Dim bCancel As Boolean = False
+            Dim reader As SqlClient.SqlDataReader = Nothing
             ' Only this first progress step is reported. OnCheckCancel is not raised in this
             ' method, so a running export cannot be cancelled.
             RaiseEvent OnProgress(3, 1, "Export dokladů", 2, 1, "Inicializace dat")
@@ -81,7 +82,7 @@ Namespace Export.Caesar
 "d.Cislo_Dokladu, " & vbLf & _
 "isnull(d.Cislo_Interni, '') as Cislo_Interni," & vbLf & _
 "isnull(d.Datum,'')as Datum," & vbLf & _
-"isnull(d.Datum_Splatnost,'') as Datum_Splatnost," & vbLf & _
+"d.Datum_Splatnost as Datum_Splatnost," & vbLf & _
 "isnull(d.Datum_ZdanPlneni,d.Datum) as Datum_ZdanPlneni," & vbLf & _
 "REPLACE(k.ICO,' ','') as ICO," & vbLf & _
 "isnull(d.Castka_Celkem,0) + isnull(dph0.Zaklad,0) as Celekm_fakt," & vbLf & _
@@ -103,7 +104,7 @@ Namespace Export.Caesar
 "end as Zaklad15," & vbLf & _
 "case " & vbLf & _
 " when (d.ID_TypDokladu = 1 and Stat = 15797 )  then isnull(DPH15.Dan,0)" & vbLf & _
-" when (d.ID_TypDokladu = 1 and Stat <> 15797) then isnull( (DPH15.Zaklad * 1.21) - DPH15.Zaklad ,0)" & vbLf & _
+" when (d.ID_TypDokladu = 1 and Stat <> 15797) then isnull( (DPH15.Zaklad * 1.15) - DPH15.Zaklad ,0)" & vbLf & _
 "when (d.ID_TypDokladu = 2)  then isnull(DPH15.Dan,0.0) " & vbLf & _
 "else 0.0" & vbLf & _
 "end as Dph15," & vbLf & _
@@ -151,17 +152,16 @@ Namespace Export.Caesar
                 cmd2.Connection = Core.NETCore.Database.Connection
 
                 cmd = New SqlClient.SqlCommand(sql, Core.NETCore.Database.Connection)
-                cmd.Parameters.AddWithValue("@DatumOd", DatumOd.Date)
+                cmd.Parameters.AddWithValue("@DatumOd", If(DatumOd = #1/1/0001#, System.Data.SqlTypes.SqlDateTime.MinValue.Value, DatumOd.Date))
                 ' Adding 86399 seconds moves the upper bound to 23:59:59 of DatumDo, so documents
                 ' from the last day are included. .Date drops any time of day from DatumOd.
-                cmd.Parameters.AddWithValue("@DatumDo", DatumDo.Date.AddSeconds(86399))
-                Dim reader As SqlClient.SqlDataReader
+                cmd.Parameters.AddWithValue("@DatumDo", If(DatumDo = #1/1/0001#, System.Data.SqlTypes.SqlDateTime.MaxValue.Value, DatumDo.Date.AddSeconds(86399)))
                 reader = cmd.ExecuteReader
 
                 Dim DodaciList As String, sb As System.Text.StringBuilder
                 DodaciList = ""
                 sb = New System.Text.StringBuilder
-                sb.AppendLine(" OBDOBI: 05.10.-06.10.15  SKLAD: SRO11-13  DATUM: 06.10.15  VERZE: 2015 (20.0)")
+                sb.AppendLine(" OBDOBI: " & DatumOd.ToString("dd.MM.") & "-" & DatumDo.ToString("dd.MM.yy") & "  SKLAD: SRO11-13  DATUM: " & Date.Today.ToString("dd.MM.yy") & "  VERZE: 2015 (20.0)")
 
                 sb.AppendLine("Typ  Dodaci list    Faktura  Int.cislo Pok.d.      Objednavka Zaloh.fakt Vystav.f Vystav.p Splatno  Zdan.pln ICO      Pob Celkem fakt Celkem p.d.  Zaklad 21%    DPH 21%  Zaklad 15%    DPH 15%   Zaklad 0% Celkem v NC    Zbozi PC    Zbozi NC   Sluzby PC   Sluzby NC  Vyrobky PC  Vyrobky NC Material PC Material NC      Zaloha K.S. FU TZ Typ PD Mena        Kurz V cizi mene Typ F Odpoc ICO FA   Pob ICO PD   Pob TP D.sazeb OD Dobropis f  Sluzby 21%  Sluzby 15% ZF-zakl.21%  ZF-DPH 21% ZF-zakl.15%  ZF-DPH 15%  ZF-zakl.0% T.Ł‡. Text na dokladu                          Celk.pd ciz  Zaklad 10%    DPH 10%  Sluzby 10% ZF-zakl.10%  ZF-DPH 10% PobDL PobFA PobPD")
                 sb.AppendLine("ÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄ ÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄ ÄÄ ÄÄ ÄÄÄÄÄÄ ÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄ ÄÄÄÄÄ ÄÄÄÄÄÄÄÄ ÄÄÄ ÄÄÄÄÄÄÄÄ ÄÄÄ ÄÄ ÄÄÄÄÄÄÄ ÄÄ ÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄÄÄÄÄÄÄ ÄÄÄÄÄ ÄÄÄÄÄ ÄÄÄÄÄ")
@@ -191,13 +191,16 @@ Namespace Export.Caesar
                         ' This branch needs a document number of at least 3 characters for the
                         ' check and takes the tail from index 5 on, so a shorter number throws and
                         ' the whole export ends with a failed response. For example, "ab0cd123" is
-                        ' written as "1123" and "ab1cd123" as "2123". If the third character is
-                        ' neither "0" nor "1", no number is written.
+                        ' written as "1123" and "ab1cd123" as "2123", cut or right-aligned to the
+                        ' 6-wide column. If the third character is neither "0" nor "1", the column
+                        ' stays blank.
+                        Dim PokDoklad As String = ""
                         If "0" = Trim(reader("Cislo_Dokladu") & "").Substring(2, 1) Then
-                            sb.Append("1" & Trim(reader("Cislo_Dokladu") & "").Substring(5))
+                            PokDoklad = "1" & Trim(reader("Cislo_Dokladu") & "").Substring(5)
                         ElseIf "1" = Trim(reader("Cislo_Dokladu") & "").Substring(2, 1) Then
-                            sb.Append("2" & Trim(reader("Cislo_Dokladu") & "").Substring(5))
+                            PokDoklad = "2" & Trim(reader("Cislo_Dokladu") & "").Substring(5)
                         End If
+                        sb.Append(Mid(PokDoklad, 1, 6).PadLeft(6)) 'Pok
 
                         sb.Append(" ")
                     Else
@@ -240,7 +243,11 @@ Namespace Export.Caesar
                     End If
 
 
-                    sb.Append(CDate(Trim(reader("Datum_Splatnost") & "")).ToString("dd.MM.yy").PadLeft(8)) 'Splatno
+                    If IsDBNull(reader("Datum_Splatnost")) Then
+                        sb.Append(DodaciList.PadLeft(8)) 'Splatno
+                    Else
+                        sb.Append(CDate(Trim(reader("Datum_Splatnost") & "")).ToString("dd.MM.yy").PadLeft(8)) 'Splatno
+                    End If
                     sb.Append(" ")
                     sb.Append(CDate(Trim(reader("Datum_ZdanPlneni") & "")).ToString("dd.MM.yy").PadLeft(8)) 'Zdan pln
                     sb.Append(" ")
@@ -340,6 +347,8 @@ Namespace Export.Caesar
                 ' Errors are not rethrown. The caller gets a failed response holding the full
                 ' exception text, and WorkCompleted is not raised.
                 Return New Global.IxleZa.EDI.Export.Export.ExportResponse(False, ex.ToString)
+            Finally
+                If reader IsNot Nothing Then reader.Close()
             End Try
         End Function
 
