@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Xml
+Imports System.Globalization
 Imports System.Windows.Forms
 Imports Infragistics.Win.UltraWinGrid.ExcelExport
 Imports Infragistics.Documents.Excel
@@ -30,6 +31,7 @@ Public Class Export
     ''' </summary>
     Public Function ExportToXML(IDStredisko As Integer, File As String, ByVal DruhDokladu As Druhy, Optional DatumOd As Date = Nothing, Optional DatumDo As Date = Nothing, Optional DokladOd As String = "", Optional DokladDo As String = "") As IxleZa.EDI.Export.Export.ExportResponse
         Dim Cancel As Boolean = False
+        Dim rd As SqlClient.SqlDataReader = Nothing
         ' This event is raised before the Try, so an exception from a handler reaches the caller
         ' instead of becoming a false response.
         RaiseEvent OnProgress(3, 1, "Export dokladů", 2, 1, "Inicializace dat")
@@ -91,7 +93,7 @@ Public Class Export
             "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) - sum(Cena_Celkem_DPH) as zaklad, sum(Cena_Celkem_DPH) as dan from DOKLADY_Polozky where DPHSazba = 15 group by id_doklad ) DPH15 on d.ID = DPH15.ID_Doklad " & vbLf &
             "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) - sum(Cena_Celkem_DPH) as zaklad, sum(Cena_Celkem_DPH) as dan from DOKLADY_Polozky where DPHSazba = 10 group by id_doklad ) DPH10 on d.ID = DPH10.ID_Doklad  " & vbLf &
             "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) as Zaklad, ((sum(Cena_Celkem_PoSleve) / 100) * 21) as Dan from DOKLADY_Polozky where DPHSazba = 0 group by id_doklad ) DPH0 on d.ID = DPH0.ID_Doklad  " & vbLf &
-            "where d.ID_DruhDokladu in (1,6,8) and d.ID_TypDokladu = 1 and d.ID_TypCeny <> 2 and a_Ciselnik_CIS_SkupinyStatu.ID = 2 and Datum>=@DatumOd AND Datum<=@DatumDo" & vbLf &
+            "where d.ID_DruhDokladu in (1,6,8) and d.ID_TypDokladu = 1 and d.ID_TypCeny <> 2 and a_Ciselnik_CIS_SkupinyStatu.ID = 2 and isnull(StornoDoklad,0) <> 1 and Datum>=@DatumOd AND Datum<=@DatumDo" & vbLf &
             " order by Datum_ZdanPlneni"
 
             ' Only documents whose 21 and 15 rate SDani add up to more than 10000 qualify. The
@@ -116,7 +118,7 @@ Public Class Export
             " order by Datum_ZdanPlneni"
 
             ' This returns one row per rate, summed over documents that have a non-empty DIC and
-            ' country group 1 and whose absolute SDani total is under 10000.
+            ' country group 1 and whose absolute SDani total is at most 10000.
             A5Select = " select " & vbLf &
             " Sazba ," & vbLf &
             " Sum(Zaklad) as Zaklad," & vbLf &
@@ -133,10 +135,10 @@ Public Class Export
             " left join (select * from DOKLADY_DPH where Sazba = 10) DPH10 on d.ID = DPH10.ID_Doklad " & vbLf &
             " left join (select * from DOKLADY_DPH where Sazba = 15) DPH15 on d.ID = DPH15.ID_Doklad " & vbLf &
             " left join (select * from DOKLADY_DPH where Sazba = 21) DPH21 on d.ID = DPH21.ID_Doklad " & vbLf &
-            " where ID_DruhDokladu in (1,6,8) and ID_TypDokladu = 2 and isnull(k.DIC,'') <> ''  and a_Ciselnik_CIS_SkupinyStatu.ID = 1 and (isnull(Abs(DPH21.SDani),0) + isnull(abs(DPH15.SDani),0) + isnull(abs(DPH10.SDani),0)) < 10000 and isnull(StornoDoklad,0) <> 1 and Datum>=@DatumOd AND Datum<=@DatumDo) IDs on q.ID_Doklad = IDs.ID group by Sazba "
+            " where ID_DruhDokladu in (1,6,8) and ID_TypDokladu = 2 and isnull(k.DIC,'') <> ''  and a_Ciselnik_CIS_SkupinyStatu.ID = 1 and (isnull(Abs(DPH21.SDani),0) + isnull(abs(DPH15.SDani),0) + isnull(abs(DPH10.SDani),0)) <= 10000 and isnull(StornoDoklad,0) <> 1 and Datum>=@DatumOd AND Datum<=@DatumDo) IDs on q.ID_Doklad = IDs.ID group by Sazba "
 
-            ' The threshold is computed per document as PoSleve + DPH over the three rates. For
-            ' example, 9000 + 1500 = 10500 passes the strict "> 10000" test.
+            ' The threshold is computed per document as the PoSleve sum over the three rates. For
+            ' example, 10500 passes the strict "> 10000" test.
             B2Select = "select " & vbLf &
             " d.Cislo_Dokladu, " & vbLf &
             " d.Datum as DPPD, " & vbLf &
@@ -152,10 +154,10 @@ Public Class Export
             " left join a_Ciselnik on a_Ciselnik.ID  = k.Stat" & vbLf &
             " left join a_Ciselnik_Staty_Skupiny on a_Ciselnik_Staty_Skupiny.ID_Stat = k.Stat " & vbLf &
             " left join a_Ciselnik_CIS_SkupinyStatu on a_Ciselnik_CIS_SkupinyStatu.ID = a_Ciselnik_Staty_Skupiny.ID_Skupina " & vbLf &
-            " left join (select id_Doklad, sum(Cena_Celkem_PoSleve) - sum(Cena_Celkem_DPH) as zaklad, sum(Cena_Celkem_DPH) as dan, sum(Cena_Celkem_PoSleve) + sum(Cena_Celkem_DPH) as CelekmsDph from DOKLADY_Polozky where DPHSazba = 21 group by id_doklad ) DPH21 on d.ID = DPH21.ID_Doklad " & vbLf &
-            " left join (select id_Doklad, sum(Cena_Celkem_PoSleve) - sum(Cena_Celkem_DPH) as zaklad, sum(Cena_Celkem_DPH) as dan, sum(Cena_Celkem_PoSleve) + sum(Cena_Celkem_DPH)  as CelekmsDph from DOKLADY_Polozky where DPHSazba = 15 group by id_doklad ) DPH15 on d.ID = DPH15.ID_Doklad " & vbLf &
-            " left join (select id_Doklad, sum(Cena_Celkem_PoSleve) - sum(Cena_Celkem_DPH) as zaklad, sum(Cena_Celkem_DPH) as dan, sum(Cena_Celkem_PoSleve) + sum(Cena_Celkem_DPH) as CelekmsDph from DOKLADY_Polozky where DPHSazba = 10 group by id_doklad ) DPH10 on d.ID = DPH10.ID_Doklad " & vbLf &
-            " where d.ID_DruhDokladu in (1,6,8) and d.ID_TypDokladu = 1 and d.ID_TypCeny <> 2 and a_Ciselnik_CIS_SkupinyStatu.ID = 1 and (isnull(DPH21.CelekmsDph,0) + isnull(DPH15.CelekmsDph,0) + isnull(DPH10.CelekmsDph,0)) > 10000  and Datum>=@DatumOd AND Datum<=@DatumDo" & vbLf &
+            " left join (select id_Doklad, sum(Cena_Celkem_PoSleve) - sum(Cena_Celkem_DPH) as zaklad, sum(Cena_Celkem_DPH) as dan, sum(Cena_Celkem_PoSleve) as CelekmsDph from DOKLADY_Polozky where DPHSazba = 21 group by id_doklad ) DPH21 on d.ID = DPH21.ID_Doklad " & vbLf &
+            " left join (select id_Doklad, sum(Cena_Celkem_PoSleve) - sum(Cena_Celkem_DPH) as zaklad, sum(Cena_Celkem_DPH) as dan, sum(Cena_Celkem_PoSleve)  as CelekmsDph from DOKLADY_Polozky where DPHSazba = 15 group by id_doklad ) DPH15 on d.ID = DPH15.ID_Doklad " & vbLf &
+            " left join (select id_Doklad, sum(Cena_Celkem_PoSleve) - sum(Cena_Celkem_DPH) as zaklad, sum(Cena_Celkem_DPH) as dan, sum(Cena_Celkem_PoSleve) as CelekmsDph from DOKLADY_Polozky where DPHSazba = 10 group by id_doklad ) DPH10 on d.ID = DPH10.ID_Doklad " & vbLf &
+            " where d.ID_DruhDokladu in (1,6,8) and d.ID_TypDokladu = 1 and d.ID_TypCeny <> 2 and a_Ciselnik_CIS_SkupinyStatu.ID = 1 and (isnull(DPH21.CelekmsDph,0) + isnull(DPH15.CelekmsDph,0) + isnull(DPH10.CelekmsDph,0)) > 10000  and isnull(StornoDoklad,0) <> 1 and Datum>=@DatumOd AND Datum<=@DatumDo" & vbLf &
             " order by DPPD "
 
             ' This threshold uses the header Castka_Celkem rather than item sums, and there is no
@@ -167,7 +169,7 @@ Public Class Export
             " sum(Cena_Celkem_DPH) as Dan," & vbLf &
             " sum(Cena_Celkem_PoSleve) + sum(Cena_Celkem_DPH) as CelekmsDph" & vbLf &
             " from DOKLADY_Polozky p " & vbLf &
-            " join (select ID from DOKLADY d where d.ID_DruhDokladu in (1,6,8) and d.ID_TypDokladu = 1 and d.ID_TypCeny <> 2 and  Castka_Celkem < 10000 and Datum>=@DatumOd AND Datum<=@DatumDo) ids on ids.ID = p.ID_Doklad" & vbLf &
+            " join (select ID from DOKLADY d where d.ID_DruhDokladu in (1,6,8) and d.ID_TypDokladu = 1 and d.ID_TypCeny <> 2 and  Castka_Celkem < 10000 and isnull(StornoDoklad,0) <> 1 and Datum>=@DatumOd AND Datum<=@DatumDo) ids on ids.ID = p.ID_Doklad" & vbLf &
             " group by p.DPHSazba"
 
             Dim csel As New SqlClient.SqlCommand
@@ -182,7 +184,7 @@ Public Class Export
             ' The upper bound is the last whole second of DatumDo; for 31.01.2016 it is 31.01.2016
             ' 23:59:59. An omitted DatumDo gives 01.01.0001 23:59:59, so no document matches.
             cmd.Parameters.Add("@DatumDo", SqlDbType.DateTime2).Value = DatumDo.Date.AddSeconds(86399)
-            Dim rd As SqlClient.SqlDataReader = cmd.ExecuteReader
+            rd = cmd.ExecuteReader
             Dim idx As Integer = 1
             While rd.Read
                 Dim radek As New DokladA1
@@ -214,11 +216,11 @@ Public Class Export
                 radek.VatID = CStr(rd("DIC") & "")
                 radek.DPPD = CDate(rd("DPPD") & "")
                 radek.KodStatu = CStr(rd("ZkratkaStat") & "")
-                radek.ZakladDane1 = CDbl(rd("Zaklad0") & "")
-                ' The slots map as follows: 1 is the zero-rate block, 2 is 15 % and 3 is 10 %.
+                radek.ZakladDane1 = CDbl(rd("Zaklad0") & "") + CDbl(rd("Zaklad21") & "")
+                ' The slots map as follows: 1 is the zero-rate block plus 21 %, 2 is 15 % and 3 is 10 %.
                 radek.ZakladDane2 = CDbl(rd("Zaklad15") & "")
                 radek.ZakladDane3 = CDbl(rd("Zaklad10") & "")
-                radek.Dan1 = CDbl(rd("Dan0") & "")
+                radek.Dan1 = CDbl(rd("Dan0") & "") + CDbl(rd("Dan21") & "")
                 radek.Dan2 = CDbl(rd("Dan15") & "")
                 radek.Dan3 = CDbl(rd("Dan10") & "")
                 A2.Add(radek)
@@ -228,7 +230,7 @@ Public Class Export
 
             cmd.CommandText = A4Select
             rd = cmd.ExecuteReader
-            idx = 0
+            idx = 1
             While rd.Read
                 Dim radek As New DokladA4
                 radek.Cislo = CStr(idx)
@@ -278,7 +280,7 @@ Public Class Export
 
             cmd.CommandText = B2Select
             rd = cmd.ExecuteReader
-            idx = 0
+            idx = 1
             While rd.Read
                 Dim radek As New DokladB2
                 radek.Cislo = idx
@@ -346,16 +348,16 @@ Public Class Export
 
             Dim VetaDr As XmlNode = Xml.CreateElement("VetaD")
             hlavicka = Xml.CreateAttribute("mesic")
-            hlavicka.Value = "1"
+            hlavicka.Value = DatumOd.Month.ToString()
             VetaDr.Attributes.Append(hlavicka)
             hlavicka = Xml.CreateAttribute("khdph_forma")
             hlavicka.Value = "B"
             VetaDr.Attributes.Append(hlavicka)
             hlavicka = Xml.CreateAttribute("rok")
-            hlavicka.Value = "2016"
+            hlavicka.Value = DatumOd.Year.ToString()
             VetaDr.Attributes.Append(hlavicka)
             hlavicka = Xml.CreateAttribute("d_poddp")
-            hlavicka.Value = "20.02.2016"
+            hlavicka.Value = Date.Today.ToString("dd.MM.yyyy")
             VetaDr.Attributes.Append(hlavicka)
             hlavicka = Xml.CreateAttribute("k_uladis")
             hlavicka.Value = "DPH"
@@ -431,9 +433,8 @@ Public Class Export
             For Each rec As DokladA1 In A1
                 Dim a As XmlNode = Xml.CreateElement("VetaA1") 'radky
                 hlavicka = Xml.CreateAttribute("c_radku")
-                ' Numeric values become attribute text through VB's implicit conversion, which
-                ' uses the current culture, so 1234.5 is written as "1234,5" under a Czech
-                ' culture.
+                ' Amounts are written with the invariant culture, so 1234.5 is always "1234.5";
+                ' row numbers use VB's implicit conversion.
                 hlavicka.Value = rec.Cislo
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dic_odb")
@@ -451,7 +452,7 @@ Public Class Export
                 hlavicka.Value = rec.KodPredmetuPlneni
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zakl_dane1")
-                hlavicka.Value = rec.ZakladDane
+                hlavicka.Value = Convert.ToString(rec.ZakladDane, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 r.AppendChild(a)
             Next
@@ -471,22 +472,22 @@ Public Class Export
                 hlavicka.Value = rec.VatID
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zakl_dane1")
-                hlavicka.Value = rec.ZakladDane1
+                hlavicka.Value = Convert.ToString(rec.ZakladDane1, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zakl_dane2")
-                hlavicka.Value = rec.ZakladDane2
+                hlavicka.Value = Convert.ToString(rec.ZakladDane2, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zakl_dane3")
-                hlavicka.Value = rec.ZakladDane3
+                hlavicka.Value = Convert.ToString(rec.ZakladDane3, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan1")
-                hlavicka.Value = rec.Dan1
+                hlavicka.Value = Convert.ToString(rec.Dan1, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan2")
-                hlavicka.Value = rec.Dan2
+                hlavicka.Value = Convert.ToString(rec.Dan2, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan3")
-                hlavicka.Value = rec.Dan3
+                hlavicka.Value = Convert.ToString(rec.Dan3, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("k_stat")
                 hlavicka.Value = rec.KodStatu
@@ -509,22 +510,22 @@ Public Class Export
                 hlavicka.Value = rec.DicOdberatele
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zakl_dane1")
-                hlavicka.Value = rec.Zaklad1
+                hlavicka.Value = Convert.ToString(rec.Zaklad1, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zakl_dane2")
-                hlavicka.Value = rec.Zaklad2
+                hlavicka.Value = Convert.ToString(rec.Zaklad2, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zakl_dane3")
-                hlavicka.Value = rec.Zaklad3
+                hlavicka.Value = Convert.ToString(rec.Zaklad3, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan1")
-                hlavicka.Value = rec.Dan1
+                hlavicka.Value = Convert.ToString(rec.Dan1, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan2")
-                hlavicka.Value = rec.Dan2
+                hlavicka.Value = Convert.ToString(rec.Dan2, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan3")
-                hlavicka.Value = rec.Dan3
+                hlavicka.Value = Convert.ToString(rec.Dan3, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zdph_44")
                 hlavicka.Value = rec.zDph44
@@ -538,22 +539,22 @@ Public Class Export
             For Each rec As DokladA5 In A5
                 Dim a As XmlNode = Xml.CreateElement("VetaA5") 'radky
                 hlavicka = Xml.CreateAttribute("zaklad_dane1")
-                hlavicka.Value = rec.Zaklad1
+                hlavicka.Value = Convert.ToString(rec.Zaklad1, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zaklad_dane2")
-                hlavicka.Value = rec.Zaklad2
+                hlavicka.Value = Convert.ToString(rec.Zaklad2, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zaklad_dane3")
-                hlavicka.Value = rec.Zaklad3
+                hlavicka.Value = Convert.ToString(rec.Zaklad3, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan1")
-                hlavicka.Value = rec.Dan1
+                hlavicka.Value = Convert.ToString(rec.Dan1, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan2")
-                hlavicka.Value = rec.Dan2
+                hlavicka.Value = Convert.ToString(rec.Dan2, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan3")
-                hlavicka.Value = rec.Dan3
+                hlavicka.Value = Convert.ToString(rec.Dan3, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 r.AppendChild(a)
             Next
@@ -576,22 +577,22 @@ Public Class Export
                 hlavicka.Value = "Konfigurace"
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zakl_dane1")
-                hlavicka.Value = rec.Zaklad1
+                hlavicka.Value = Convert.ToString(rec.Zaklad1, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zakl_dane2")
-                hlavicka.Value = rec.Zaklad2
+                hlavicka.Value = Convert.ToString(rec.Zaklad2, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zakl_dane3")
-                hlavicka.Value = rec.Zaklad3
+                hlavicka.Value = Convert.ToString(rec.Zaklad3, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan1")
-                hlavicka.Value = rec.Dan1
+                hlavicka.Value = Convert.ToString(rec.Dan1, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan2")
-                hlavicka.Value = rec.Dan2
+                hlavicka.Value = Convert.ToString(rec.Dan2, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan3")
-                hlavicka.Value = rec.Dan3
+                hlavicka.Value = Convert.ToString(rec.Dan3, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zdph_44")
                 hlavicka.Value = rec.zDph44
@@ -602,22 +603,22 @@ Public Class Export
             For Each rec As DokladB3 In B3
                 Dim a As XmlNode = Xml.CreateElement("VetaB3") 'radky
                 hlavicka = Xml.CreateAttribute("zaklad_dane1")
-                hlavicka.Value = rec.Zaklad1
+                hlavicka.Value = Convert.ToString(rec.Zaklad1, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zaklad_dane2")
-                hlavicka.Value = rec.Zaklad2
+                hlavicka.Value = Convert.ToString(rec.Zaklad2, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("zaklad_dane3")
-                hlavicka.Value = rec.Zaklad3
+                hlavicka.Value = Convert.ToString(rec.Zaklad3, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan1")
-                hlavicka.Value = rec.Dan1
+                hlavicka.Value = Convert.ToString(rec.Dan1, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan2")
-                hlavicka.Value = rec.Dan2
+                hlavicka.Value = Convert.ToString(rec.Dan2, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 hlavicka = Xml.CreateAttribute("dan3")
-                hlavicka.Value = rec.Dan3
+                hlavicka.Value = Convert.ToString(rec.Dan3, CultureInfo.InvariantCulture)
                 a.Attributes.Append(hlavicka)
                 r.AppendChild(a)
             Next
@@ -663,6 +664,7 @@ Public Class Export
         Catch ex As Exception
             ' Any failure from SQL, conversion or file output comes back as a false response
             ' carrying the full exception text, stack trace included, instead of being thrown.
+            If rd IsNot Nothing AndAlso Not rd.IsClosed Then rd.Close()
             Return New IxleZa.EDI.Export.Export.ExportResponse(False, ex.ToString)
         End Try
     End Function
