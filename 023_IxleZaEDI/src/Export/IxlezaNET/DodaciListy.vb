@@ -15,7 +15,7 @@ Namespace Export.IxlezaNET
             Dim header As String = "H;"
             Dim Filename As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\DL_" & Core.NETCore.Warehouse.Vydejka.Cislo(IDDoklad) & "_" & Format(Now(), "ddMMyyyyHHmmss") & ".txt"
             ' Writes in code page 1252 and replaces any file of the same name.
-            Dim sw As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Filename, False, System.Text.Encoding.GetEncoding(1252))
+            Using sw As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Filename, False, System.Text.Encoding.GetEncoding(1252))
 
             Dim PoleDokladu As New List(Of Integer)
             PoleDokladu.Add(IDDoklad)
@@ -72,7 +72,7 @@ Namespace Export.IxlezaNET
                     ' Price and VAT share 18 characters: 12 for the price, the separator, then 5
                     ' for VAT. Zero VAT is written as "00,00" to keep that width.
                     If prvek.Value.VAT = "0" Then
-                        sw.Write(Replace((RepairPrice(Math.Abs(prvek.Value.UnitPriceAfterDiscount)) & ";00,00").PadLeft(18, " "c), ".", ","))
+                        sw.Write(Replace((RepairPrice(Replace(Math.Abs(prvek.Value.UnitPriceAfterDiscount), ".", ",")) & ";00,00").PadLeft(18, " "c), ".", ","))
                     Else
                         sw.Write(Replace(RepairPrice(Replace(Math.Abs(prvek.Value.UnitPriceAfterDiscount), ".", ",")) & ";" & prvek.Value.VAT & ",00", ".", ",").PadLeft(18, " "c))
                     End If
@@ -95,6 +95,7 @@ Namespace Export.IxlezaNET
                 sw.Write("S;                    ;                                        ;            ;     ;" & String.Concat(Pocet, ",00").PadLeft(12, " "c) & ";" & RepairPrice(Replace(CStr(doklad.Value), ".", ",")).PadLeft(12, " "c) & ";            ;")
             Next doklad
             sw.Close()
+            End Using
             ExportToApsi = Filename
         End Function
 
@@ -147,8 +148,8 @@ Namespace Export.IxlezaNET
         ''' <param name="DateTo">Datum do</param>
         ''' <param name="FilePath">Výstup souboru XML</param>
         Public Shared Sub ExportToIxlezaXML(IDPartner As Integer, DateFrom As DateTime, DateTo As DateTime, FilePath As String)
-            ' Exceptions are caught and not passed on. TaskHide runs on both paths, so the task
-            ' window closes either way.
+            ' Exceptions are shown to the user after TaskHide. TaskHide runs on both paths, so the
+            ' task window closes either way.
             Try
                 Core.NETCore.UserInterface.UI.TaskShow(Nothing, "EDI - Export dat (Vydané doklady) ", "Export dat", "Probíhá export dat do formátu IXLEZA EDI XML")
                 Dim DokladyList As RALMETECInformation.DeliveryNoteList = [Shared].Functions.GetDeliveryNoteList(IDPartner, DateFrom, DateTo)
@@ -159,6 +160,7 @@ Namespace Export.IxlezaNET
                 Core.NETCore.UserInterface.UI.TaskHide()
             Catch ex As Exception
                 Core.NETCore.UserInterface.UI.TaskHide()
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
             End Try
         End Sub
 
@@ -179,6 +181,7 @@ Namespace Export.IxlezaNET
                 Core.NETCore.UserInterface.UI.TaskHide()
             Catch ex As Exception
                 Core.NETCore.UserInterface.UI.TaskHide()
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
             End Try
         End Sub
 
