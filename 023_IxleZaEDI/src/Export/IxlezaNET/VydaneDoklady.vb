@@ -27,6 +27,8 @@ Namespace Export.IxlezaNET
                     Filename = My.Computer.FileSystem.SpecialDirectories.Temp & "\PG_" & Core.NETCore.Doklady.Vydane.Doklad.CisloDokladu(IDDoklad) & "_" & Format(Now(), "ddMMyyyyHHmmss") & ".txt"
                     zahlavi = "PARAGON             ;vystavený programem Ixleza 7"
                     Exit Select
+                Case Else
+                    Filename = My.Computer.FileSystem.SpecialDirectories.Temp & "\" & Core.NETCore.Doklady.Vydane.Doklad.CisloDokladu(IDDoklad) & "_" & Format(Now(), "ddMMyyyyHHmmss") & ".txt"
             End Select
             Dim header As String = "H;"
             Dim row As String = "T"
@@ -35,6 +37,7 @@ Namespace Export.IxlezaNET
 
             ' Writes in code page 1252 and replaces any file of the same name.
             Dim sw As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Filename, False, System.Text.Encoding.GetEncoding(1252))
+            Try
             Dim PoleFA As New List(Of Integer)
             PoleFA.Add(IDDoklad)
 
@@ -113,10 +116,12 @@ Namespace Export.IxlezaNET
                 ' The sum row leaves the first four columns blank at their widths. It puts the
                 ' summed quantity under Mnozstvi and the document total under Celkem. For example,
                 ' Pocet 7 becomes "7,00" right-aligned to 12 characters.
-                sw.Write(sumrow & ";                    ;                                        ;            ;     ;" & String.Concat(Pocet, ",00").PadLeft(12, " "c) & ";" & RepairPrice(doklad.Value).PadLeft(12, " "c) & ";            ;")
+                sw.Write(sumrow & ";                    ;                                        ;            ;     ;" & String.Concat(Pocet, ",00").PadLeft(12, " "c) & ";" & RepairPrice(Replace(doklad.Value, ".", ",")).PadLeft(12, " "c) & ";            ;")
             Next doklad
 
-            sw.Close()
+            Finally
+                sw.Close()
+            End Try
             ExportToApsi = Filename
         End Function
 
