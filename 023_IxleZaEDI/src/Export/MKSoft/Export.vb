@@ -39,6 +39,7 @@ Namespace Export.MKSoft
                 Dim sqlSelectForIDStreisko As String = "select IDStredisko from EDI_SETTINGS_MKSOFT where SET_ID = 999"
                 Dim sqlCommand As New SqlCommand(sqlSelectForIDStreisko, NETCore.Database.Connection)
                 Dim SqlDataReader = sqlCommand.ExecuteReader
+                Try
 
                 While SqlDataReader.Read
 
@@ -47,11 +48,13 @@ Namespace Export.MKSoft
 
                     MKSoftConfigurations.Add(SqlDataReader("IDStredisko"), tmp.getConfig(SqlDataReader("IDStredisko")))
                 End While
+                Finally
 
                 ' The reader must be closed before the next ExecuteReader on the same connection.
                 ' Without MARS, ADO.NET allows only one open reader per connection, and every
                 ' query below reuses NETCore.Database.Connection.
                 NETCore.Database.Close(SqlDataReader, sqlCommand)
+                End Try
 
                 Dim is20150101Used As Boolean = False
 
@@ -644,6 +647,7 @@ Namespace Export.MKSoft
                 Dim Adresar As New FormatDefinition.Adresar
                 Dim sqlCommand = New SqlCommand(sqlAdresar, NETCore.Database.Connection)
                 Dim SqlDataReader = sqlCommand.ExecuteReader
+                Try
 
                 While SqlDataReader.Read
 
@@ -663,7 +667,9 @@ Namespace Export.MKSoft
                                                            Now))
 
                 End While
+                Finally
                 NETCore.Database.Close(SqlDataReader, sqlCommand)
+                End Try
 
 
                 Dim sqlDoklady As String = "SELECT * FROM ( " _
@@ -680,6 +686,7 @@ Namespace Export.MKSoft
                 Dim DokladySaldo As New FormatDefinition.DokladySaldo
                 sqlCommand = New SqlCommand(sqlDoklady, NETCore.Database.Connection)
                 SqlDataReader = sqlCommand.ExecuteReader
+                Try
                 While SqlDataReader.Read
 
                     Dim jeZahranicni As Boolean = IIf(Val(SqlDataReader("Je_Zahranicni") & "") = 1.0,
@@ -854,7 +861,9 @@ Namespace Export.MKSoft
 
                 End While
 
+                Finally
                 NETCore.Database.Close(SqlDataReader, sqlCommand)
+                End Try
 
                 Dim XMLdoc As New XmlDocument
                 Dim Adresa As Core.Shared.Setting.Structures.Adresa = Core.Setting.SettingForProvozovnyStrediskaSklady.AdresaSidla(CurrentConnection.mdCurrent.GetCurrentSessionInfo)
@@ -868,9 +877,8 @@ Namespace Export.MKSoft
                 Data.Attributes.Append(att)
 
                 att = XMLdoc.CreateAttribute("datumcas")
-                ' Here "hh" is the 12-hour hour with no AM/PM marker, so 14:05 is written as
-                ' 02:05.
-                att.Value = Format(Now, "dd.MM.yyyy hh:mm")
+                ' Here "HH" is the 24-hour hour, so 14:05 is written as 14:05.
+                att.Value = Format(Now, "dd.MM.yyyy HH:mm")
                 Data.Attributes.Append(att)
 
                 att = XMLdoc.CreateAttribute("popis")
