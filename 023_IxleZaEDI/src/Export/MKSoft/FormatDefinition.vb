@@ -491,7 +491,7 @@ Public Class FormatDefinition
             iTypFaktury = _TypFA
             ' Every invoice built here gets ZmenaID 1, whatever its source.
             iZmenaID = 1
-            iDatumVytvoreni = Now
+            iDatumVytvoreni = _DatumVytvoreni
             iJeZahranicni = _JeZahranicni
             ' Each invoice starts with its own empty split list. Splits are added afterwards
             ' through the Rozuctovani property.
