@@ -244,7 +244,7 @@ Namespace Export.MoneyFakturyPrijate
                     SqlCmdData.Parameters.AddWithValue("@DokladOd", Microsoft.VisualBasic.Trim(DokladOd))
                     SqlCmdData.Parameters.AddWithValue("@DokladDo", Microsoft.VisualBasic.Trim(DokladDo))
                 End If
-                Dim dtrData As SqlClient.SqlDataReader = SqlCmdData.ExecuteReader()
+                Using dtrData As SqlClient.SqlDataReader = SqlCmdData.ExecuteReader()
                 Dim PuvodniDoklad As Integer = 0
                 Dim UplatneniDPHPolozky As Integer = 0
                 Dim Datum As Date
@@ -379,6 +379,7 @@ Namespace Export.MoneyFakturyPrijate
                                 )
                         End While
                 End Select
+                End Using
 
 
                 Dim Doc As New XmlDocument()
