@@ -44,7 +44,7 @@ Public Class Export
         Dim outstring As String
 
         Dim cmd1 As SqlCommand
-        Dim sqlFaktura As SqlDataReader
+        Dim sqlFaktura As SqlDataReader = Nothing
 
         ' Phase 1 of 3 (loading the data) is reported once, before the query runs.
         RaiseEvent OnProgress(3, 1, "Export dokladů", 2, 1, "Inicializace dat")
@@ -84,10 +84,10 @@ Public Class Export
                         "CASE WHEN DOKLADY.ID_FormaUhrady = 1 THEN 'Z1' WHEN DOKLADY.ID_FormaUhrady = 2 THEN 'Z2' WHEN DOKLADY.ID_FormaUhrady = 3 THEN 'Z3' WHEN DOKLADY.ID_FormaUhrady = 4 THEN 'Z4' WHEN DOKLADY.ID_FormaUhrady = 5 THEN 'Z5' WHEN DOKLADY.ID_FormaUhrady = 6 THEN 'Z6' ELSE 'Z6' END as zpusobuhrady, " &
                         "1 as zmenaid, region.ID as cleneniDPH, @Sazba1 as sazbDphZ, @Sazba2 as sazbaDphS " &
                         "FROM Doklady " &
-                        "Left Join (SELECT ID_Doklad,Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani " &
-                        "from DOKLADY_DPH WHERE Sazba=@Sazba1 OR Sazba=@Sazba1B GROUP BY ID_Doklad,Sazba) DPH1 ON DOKLADY.ID=DPH1.ID_Doklad " &
-                        "Left Join (SELECT ID_Doklad,Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani " &
-                        "from DOKLADY_DPH WHERE Sazba=@Sazba2 OR Sazba=@Sazba2B GROUP BY ID_Doklad,Sazba) DPH2 ON DOKLADY.ID=DPH2.ID_Doklad " &
+                        "Left Join (SELECT ID_Doklad,MAX(Sazba) as Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani " &
+                        "from DOKLADY_DPH WHERE Sazba=@Sazba1 OR Sazba=@Sazba1B GROUP BY ID_Doklad) DPH1 ON DOKLADY.ID=DPH1.ID_Doklad " &
+                        "Left Join (SELECT ID_Doklad,MAX(Sazba) as Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani " &
+                        "from DOKLADY_DPH WHERE Sazba=@Sazba2 OR Sazba=@Sazba2B GROUP BY ID_Doklad) DPH2 ON DOKLADY.ID=DPH2.ID_Doklad " &
                         "Left Join a_Ciselnik Mena on Mena.ID=DOKLADY.ID_Mena " &
                         "Left Join a_Ciselnik MenaCizi on MenaCizi.ID=DOKLADY.ID_Mena_Cizi " &
                         "Left Join DOPRAVA_CIS_SeznamDoprav ON DOKLADY.ID_Doprava = DOPRAVA_CIS_SeznamDoprav.ID " &
@@ -255,8 +255,8 @@ Public Class Export
                                                 Core.NETCore.Database.cSysnum(Trim("0"))
                                             ))
             End While
-            ' The reader is closed before any XML work. On an exception it stays open until the
-            ' connection handles it.
+            ' The reader is closed before any XML work. On an exception it is closed in the Catch
+            ' block.
             sqlFaktura.Close()
 
             ' This document is only the input of the stylesheet. Its WINDOWS-1250 declaration does
@@ -768,10 +768,11 @@ Public Class Export
 
             ' FileMode.Create overwrites an existing file. Encoding.UTF8 also writes a byte order
             ' mark at the start.
-            Dim fs As New System.IO.FileStream(File, System.IO.FileMode.Create)
-            Dim sw As New System.IO.StreamWriter(fs, System.Text.Encoding.UTF8)
-            sw.Write(outstring)
-            sw.Close()
+            Using fs As New System.IO.FileStream(File, System.IO.FileMode.Create)
+                Using sw As New System.IO.StreamWriter(fs, System.Text.Encoding.UTF8)
+                    sw.Write(outstring)
+                End Using
+            End Using
 
             swt.Close()
 
@@ -780,6 +781,7 @@ Public Class Export
 
         Catch ex As Exception
             ' ex.ToString includes the stack trace, and it becomes the error text of the response.
+            If sqlFaktura IsNot Nothing AndAlso Not sqlFaktura.IsClosed Then sqlFaktura.Close()
             Return New IxleZa.EDI.Export.Export.ExportResponse(False, ex.ToString)
         End Try
 
