@@ -193,7 +193,7 @@ Public Class Export
                 Cmd.Parameters.AddWithValue("@DokladDo", Trim(DokladDo))
             End If
 
-            Dim rd As SqlClient.SqlDataReader = Cmd.ExecuteReader
+            Using rd As SqlClient.SqlDataReader = Cmd.ExecuteReader
 
             Do While rd.Read
 
@@ -257,6 +257,7 @@ Public Class Export
             Loop
 
             rd.Close()
+            End Using
 
 #End Region
 
@@ -627,13 +628,14 @@ Public Class Export
             data = data.Replace("encoding=""utf-16""", "")
             data = data.Replace("encoding= ""utf-16""", "")
 
-            Dim fileStream As New FileStream(File, FileMode.Create)
+            Using fileStream As New FileStream(File, FileMode.Create)
             ' Encoding.UTF8 writes a byte order mark before the text. FileMode.Create replaces an
             ' existing file of the same name, so if writing throws, the old file is already gone
             ' and the new one may be empty or partial while a failure is returned.
             Dim writer As New StreamWriter(fileStream, System.Text.Encoding.UTF8)
             writer.Write(data)
             writer.Close()
+            End Using
             xWrite.Close()
 
             ' Raised only after the file has been written and closed. A failed run never raises
