@@ -118,10 +118,9 @@ Public Class Export
             sql += "SYSTEM_Kontakty ON DOKLADY.ID_Kontakt = SYSTEM_Kontakty.ID " & vbLf
             sql += "Left join " & vbLf
             ' A partner's country is joined through its country groups. A country that belongs to
-            ' several groups gives one row per group, and each row is added to Doc. A document
-            ' appears only once while its country is in at most one group. A country in no group
-            ' leaves cleneniDPH NULL.
-            sql += "(SELECT a_Ciselnik_CIS_SkupinyStatu.ID, a_Ciselnik_Staty_Skupiny.ID_Stat FROM a_Ciselnik_CIS_SkupinyStatu JOIN a_Ciselnik_Staty_Skupiny ON a_Ciselnik_CIS_SkupinyStatu.ID = a_Ciselnik_Staty_Skupiny.ID_Skupina) region ON SYSTEM_Kontakty.Stat = region.ID_Stat " & vbLf
+            ' several groups takes its lowest group ID, so each document appears only once. A
+            ' country in no group leaves cleneniDPH NULL.
+            sql += "(SELECT MIN(a_Ciselnik_CIS_SkupinyStatu.ID) as ID, a_Ciselnik_Staty_Skupiny.ID_Stat FROM a_Ciselnik_CIS_SkupinyStatu JOIN a_Ciselnik_Staty_Skupiny ON a_Ciselnik_CIS_SkupinyStatu.ID = a_Ciselnik_Staty_Skupiny.ID_Skupina GROUP BY a_Ciselnik_Staty_Skupiny.ID_Stat) region ON SYSTEM_Kontakty.Stat = region.ID_Stat " & vbLf
             ' ID_TypDokladu 1 selects received documents, and kinds 14 and 15 are left out. An
             ' IDStredisko of -1 or less drops the cost-centre filter, so every cost centre is
             ' exported.
@@ -150,6 +149,7 @@ Public Class Export
             Dim StylZaokrouhleni As Object = Settings.Export.Pohoda.Shared.StylZaokrouhleni(ExportType.PohodaPrijateDokladyXML)
             Dim TypZaokrouhleni As Object = Settings.Export.Pohoda.Shared.TypZaokrouhleni(ExportType.PohodaPrijateDokladyXML)
 
+            Try
             While rdr.Read()
                 ' Every amount goes through cSysnum and then Round with the one configured style
                 ' and type, so all totals in the file are rounded the same way. The VAT rates
@@ -159,9 +159,11 @@ Public Class Export
                 ' Predkontace and UcetniJednotka are the same for every row.
                 Doc.Add(New FormatDefinition.Faktura(Trim(rdr("nazevdod") & ""), Trim(rdr("ulicedod") & ""), Trim(rdr("mestodod") & ""), Trim(rdr("pscdod") & ""), Trim(rdr("ADR_Stat_Zkratka") & ""), Trim(rdr("icodod") & ""), Trim(rdr("dicdod") & ""), Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("kurzmena") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Trim(rdr("poznamka") & ""), Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("castkazaokrouhleni") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, rdr("cislointerni"), Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("castkazaklad") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("castkadph") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("castkacelkem") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("castkazaloha") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("castka") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, CType(rdr("fakturazmena"), DateTime), Val(rdr("ID") & ""), Trim(rdr("text") & ""), Trim(rdr("pz") & ""), Trim(rdr("zauctovana") & ""), Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("kuhradecm") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("kuhrade") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("cena") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("cenasdph1") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("cenadph1") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("cenabezdph1") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("cenasdph2") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("cenadph2") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, Core.Utils.UtilsNumeric.Round(cSysnum(Trim(rdr("cenabezdph2") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene, cSysnum(Trim(rdr("pdph1") & "")), cSysnum(Trim(rdr("pdph2") & "")), Trim(rdr("menacizi") & ""), Val(rdr("firmaid") & ""), Val(rdr("firucet") & ""), Trim(rdr("sposobdopravy") & ""), Trim(rdr("sposobuhrady") & ""), CType(rdr("datumsplatnosti"), DateTime), CType(rdr("datumdodania"), DateTime), rdr("datum"), Trim(rdr("ksymbol") & ""), Trim(rdr("vsymbol") & ""), Trim(rdr("cislo") & ""), Trim(rdr("typ") & ""), Trim(rdr("typtext") & ""), CDate(Trim(rdr("vytvorenie") & "")), Trim("" & Predkontace), Trim("" & UcetniJednotka), Trim(rdr("cleneniDPH") & ""), Trim(rdr("Je_Zahranicni")) & "" = "1", Trim(rdr("DIC_2") & ""), Trim(rdr("DokladDod_1") & "")))
             End While
-            ' All rows are held in Doc, so the reader is released before any XML is built or any
-            ' document is locked.
-            Core.NETCore.Database.Close(rdr, cmd)
+            Finally
+                ' All rows are held in Doc, so the reader is released before any XML is built or any
+                ' document is locked.
+                Core.NETCore.Database.Close(rdr, cmd)
+            End Try
 
 
             'Zakladni inicializace XML
@@ -317,7 +319,7 @@ Public Class Export
                     _classificationKVDPH.AppendChild(_classificationKVDPHIds)
                     Dim _classificationKVDPHText As Xml.XmlText
                     If Doc.Item(i).CleneniDPH = 1 Then
-                        If Settings.Export.Pohoda.Shared.CleneniDPHTuzemsko = "" Then
+                        If Settings.Export.Pohoda.Shared.CleneniKVDPHTuzemsko = "" Then
                             _classificationKVDPHText = _Document.CreateTextNode("")
                             _classificationKVDPHIds.AppendChild(_classificationKVDPHText)
                         Else
@@ -325,7 +327,7 @@ Public Class Export
                             _classificationKVDPHIds.AppendChild(_classificationKVDPHText)
                         End If
                     Else
-                        If Settings.Export.Pohoda.Shared.CleneniDPHZahranici = "" Then
+                        If Settings.Export.Pohoda.Shared.CleneniKVDPHZahranici = "" Then
                             _classificationKVDPHText = _Document.CreateTextNode("")
                             _classificationKVDPHIds.AppendChild(_classificationKVDPHText)
                         Else
