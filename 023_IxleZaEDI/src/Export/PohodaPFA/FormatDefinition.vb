@@ -496,7 +496,7 @@ Public Class FormatDefinition
             iTypFaktury = _TypFA
             iTypText = _TypText
             iZmenaID = 1
-            iDatumVytvoreni = Now
+            iDatumVytvoreni = _DatumVytvoreni
             iPredkontace = _Predkontace
             iUcetniJednotka = _UcetniJednotka
             ' Always starts with no allocations. Amounts split across accounts must be added
