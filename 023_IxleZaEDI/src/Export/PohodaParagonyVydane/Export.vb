@@ -19,8 +19,8 @@ Public Class Export
             ' cleneniDPH is 'UD' only when the contact's state is in group 1; a state in another
             ' group, or in no group, gives 'UDdodEU'. The date filter runs on the outer query and
             ' covers whole days, from 00:00:00 on DatumOd to 23:59:59 on DatumDo. The dates go
-            ' into the SQL text as dd.MM.yyyy literals, so the server's date format settings
-            ' decide how they are read.
+            ' into the SQL text as yyyyMMdd literals, which the server reads the same way
+            ' whatever its date format settings are.
             Dim sSQL As String = "DECLARE @Sazba1 decimal(18,2) ; SET @Sazba1 = isnull((SELECT Hodnota FROM GLOBAL_DPH_Sazby WHERE IDKey=1),0.00) " &
                                  "DECLARE @Sazba2 decimal(18,2) ; SET @Sazba2 = isnull((SELECT Hodnota FROM GLOBAL_DPH_Sazby WHERE IDKey=2),0.00) " &
                                  "DECLARE @Sazba1B decimal(18,2) ; SET @Sazba1B =  isnull((SELECT Hodnota FROM GLOBAL_DPH_Sazby WHERE IDKey=4),0.00) " &
@@ -103,18 +103,18 @@ Public Class Export
                                  "ELSE 'UDdodEU' " &
                                  "END as cleneniDPH " &
                                  "FROM Doklady " &
-                                 "Left Join (SELECT ID_Doklad,Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani from DOKLADY_DPH WHERE Sazba=@Sazba1 or Sazba=@Sazba1B  GROUP BY ID_Doklad,Sazba) DPH1 ON DOKLADY.ID=DPH1.ID_Doklad " &
-                                 "Left Join (SELECT ID_Doklad,Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani from DOKLADY_DPH WHERE Sazba=@Sazba2 or Sazba=@Sazba2B GROUP BY ID_Doklad,Sazba) DPH2 ON DOKLADY.ID=DPH2.ID_Doklad " &
+                                 "Left Join (SELECT ID_Doklad,MAX(Sazba) as Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani from DOKLADY_DPH WHERE Sazba=@Sazba1 or Sazba=@Sazba1B  GROUP BY ID_Doklad) DPH1 ON DOKLADY.ID=DPH1.ID_Doklad " &
+                                 "Left Join (SELECT ID_Doklad,MAX(Sazba) as Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani from DOKLADY_DPH WHERE Sazba=@Sazba2 or Sazba=@Sazba2B GROUP BY ID_Doklad) DPH2 ON DOKLADY.ID=DPH2.ID_Doklad " &
                                  "Left Join a_Ciselnik Mena on Mena.ID=DOKLADY.ID_Mena " &
                                  "Left Join a_Ciselnik MenaCizi on MenaCizi.ID=DOKLADY.ID_Mena_Cizi " &
                                  "Left Join DOPRAVA_CIS_SeznamDoprav ON DOKLADY.ID_Doprava = DOPRAVA_CIS_SeznamDoprav.ID " &
                                  "Left Join DOKLADY_CIS_FormyUhrady  ON DOKLADY.ID_FormaUhrady = DOKLADY_CIS_FormyUhrady.ID	" &
                                  "Left join SYSTEM_Kontakty ON DOKLADY.ID_Kontakt = SYSTEM_Kontakty.ID" &
-                                 " Left join (SELECT a_Ciselnik_CIS_SkupinyStatu.ID, a_Ciselnik_Staty_Skupiny.ID_Stat" &
+                                 " Left join (SELECT DISTINCT a_Ciselnik_CIS_SkupinyStatu.ID, a_Ciselnik_Staty_Skupiny.ID_Stat" &
                                  " FROM a_Ciselnik_CIS_SkupinyStatu JOIN a_Ciselnik_Staty_Skupiny" &
-                                 " ON a_Ciselnik_CIS_SkupinyStatu.ID = a_Ciselnik_Staty_Skupiny.ID_Skupina) region ON SYSTEM_Kontakty.Stat = region.ID_Stat" &
+                                 " ON a_Ciselnik_CIS_SkupinyStatu.ID = a_Ciselnik_Staty_Skupiny.ID_Skupina WHERE a_Ciselnik_CIS_SkupinyStatu.ID = 1) region ON SYSTEM_Kontakty.Stat = region.ID_Stat" &
                                  " WHERE ID_TypDokladu=2 AND ID_DruhDokladu = 6 " & IIf(IDStredisko > -1, " AND DOKLADY.ID_Stredisko=" & IDStredisko & " ", "") & " ) DTBL " &
-                                 "WHERE Datum>='" & Format(DatumOd, "dd.MM.yyyy") & " 00:00:00' AND Datum<='" & Format(DatumDo, "dd.MM.yyyy") & " 23:59:59'"
+                                 "WHERE Datum>='" & DatumOd.ToString("yyyyMMdd", CultureInfo.InvariantCulture) & " 00:00:00' AND Datum<='" & DatumDo.ToString("yyyyMMdd", CultureInfo.InvariantCulture) & " 23:59:59'"
 
 
             ' Both settings are looked up for this export type only, and every amount and the
@@ -123,10 +123,10 @@ Public Class Export
             Dim PermittedRoundType As Utils.Enums.RoundType = Settings.Export.Pohoda.Shared.TypZaokrouhleni(EDI.Export.ExportType.PohodaVydaneParagonyXML)
 
             Dim Paragony As Paragony = New Paragony
-            Dim Cmd As New System.Data.SqlClient.SqlCommand(sSQL, NETCore.Database.Connection)
+            Using Cmd As New System.Data.SqlClient.SqlCommand(sSQL, NETCore.Database.Connection)
             ' Rows are read in the order the server returns them, and that order becomes the order
             ' of the data pack items.
-            Dim oRd As SqlClient.SqlDataReader = Cmd.ExecuteReader
+            Using oRd As SqlClient.SqlDataReader = Cmd.ExecuteReader
             While oRd.Read
 
                 Dim tmpVal As Double = 0.0
@@ -165,6 +165,8 @@ Public Class Export
                 )
 
             End While
+            End Using
+            End Using
 
             ' The whole document is built in memory first and written only at the end. A failure
             ' before Save therefore leaves any existing file untouched.
