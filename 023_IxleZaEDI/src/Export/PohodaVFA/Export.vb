@@ -30,6 +30,9 @@ Namespace Export.PohodaVFA
         ''' Handlers of OnCheckCancel can stop the run between documents or items.
         ''' </summary>
         Public Function ExportToXML(ByVal IDStredisko As Integer, ByVal File As String, ByVal Predkontace As String, ByVal UcetniJednotka As String, ByVal SkVerze As Boolean, ByVal Zamknout As Boolean, Optional DatumOd As Date = Nothing, Optional DatumDo As Date = Nothing, Optional DokladOd As String = "", Optional DokladDo As String = "") As ExportResponse
+            Dim dr As SqlClient.SqlDataReader = Nothing
+            Dim dread As SqlClient.SqlDataReader = Nothing
+            Dim dread_dph As SqlClient.SqlDataReader = Nothing
             Try
                 Dim Cancel As Boolean = False
                 ' Progress runs in three phases: 1 loads the data, 2 generates the file with one
@@ -171,7 +174,7 @@ Namespace Export.PohodaVFA
                     cmd.Parameters.AddWithValue("@DokladOd", Trim(DokladOd))
                     cmd.Parameters.AddWithValue("@DokladDo", Trim(DokladDo))
                 End If
-                Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
+                dr = cmd.ExecuteReader
                 ' One command is reused for every document's VAT lines, so only one of its readers
                 ' may be open at a time.
                 Dim cmddph As New SqlClient.SqlCommand
@@ -209,7 +212,7 @@ Namespace Export.PohodaVFA
                         , Utils.UtilsNumeric.Round(Database.cSysnum(Trim(dr.Item("cenasdph1") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene _
                         , Utils.UtilsNumeric.Round(Database.cSysnum(Trim(dr.Item("cenadph1") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene _
                         , Utils.UtilsNumeric.Round(Database.cSysnum(Trim(dr.Item("cenabezdph1") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene _
-                        , Utils.UtilsNumeric.Round(Database.cSysnum(Trim(dr.Item("cenasdph1") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene _
+                        , Utils.UtilsNumeric.Round(Database.cSysnum(Trim(dr.Item("cenasdph2") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene _
                         , Utils.UtilsNumeric.Round(Database.cSysnum(Trim(dr.Item("cenadph2") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene _
                         , Utils.UtilsNumeric.Round(Database.cSysnum(Trim(dr.Item("cenabezdph2") & "")), StylZaokrouhleni, TypZaokrouhleni).Cislo_Zaokrouhlene _
                         , Database.cSysnum(Trim(dr.Item("pdph1") & "")) _
@@ -242,7 +245,7 @@ Namespace Export.PohodaVFA
                                              "left join DOKLADY on Doklady.ID = DOKLADY_DPH.ID_Doklad " & _
                                              "left join a_Ciselnik Mena on Mena.ID = DOKLADY.ID_Mena_Cizi " & _
                                              "where DOKLADY_DPH.ID_Doklad = " & CStr(faktura.FakturaID)
-                    Dim dread As SqlClient.SqlDataReader = cmddph.ExecuteReader
+                    dread = cmddph.ExecuteReader
                     While dread.Read
                         ' IDMenaCizi goes through CInt on a string. A VAT line whose document has
                         ' no ID_Mena_Cizi therefore gives CInt("") and throws, which ends the
@@ -282,7 +285,7 @@ Namespace Export.PohodaVFA
                                                  " where not DOKLADY.Cislo_Dokladu is null " & _
                                                  " and  DOKLADY_Polozky.id_doklad = " & CStr(faktura_dph.FakturaID) & _
                                                  " group by DOKLADY.Cislo_Dokladu"
-                        Dim dread_dph As SqlClient.SqlDataReader = cmd_dph.ExecuteReader
+                        dread_dph = cmd_dph.ExecuteReader
                         While dread_dph.Read
                             sqlComboPoznamka.Append(" / fa. č " & Trim(dread_dph!Cislo_Dokladu) & " ")
                         End While
@@ -1417,6 +1420,9 @@ Namespace Export.PohodaVFA
                 RaiseEvent WorkCompleted()
                 Return New ExportResponse(True)
             Catch ex As Exception
+                If dread_dph IsNot Nothing AndAlso Not dread_dph.IsClosed Then dread_dph.Close()
+                If dread IsNot Nothing AndAlso Not dread.IsClosed Then dread.Close()
+                If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
                 ' Every failure, including a database error, a cast error or a save error, returns
                 ' as a response carrying the full exception text instead of being rethrown.
                 Return New ExportResponse(False, ex.ToString)
