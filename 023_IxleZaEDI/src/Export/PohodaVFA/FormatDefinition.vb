@@ -445,7 +445,7 @@ Public Class FormatDefinition
             iTypFaktury = _TypFA
             iTypText = _TypText
             iZmenaID = 1
-            iDatumVytvoreni = Now
+            iDatumVytvoreni = _DatumVytvoreni
             iPredkontace = _Predkontace
             iUcetniJednotka = _UcetniJednotka
             ' Both collections start empty here, so Rozuctovani and Polozky are never Nothing on a
