@@ -156,6 +156,7 @@ Partial Public Class Add_ProduktAkcePolozkaZaBodySkupiny
         Else
 
             ' -1 is the all-groups entry; the subgroup falls back to the first list entry.
+            If Me.CboSkupina.SelectedItem Is Nothing Then Exit Sub
             If Me.CboSkupina.SelectedItem.DataValue = -1 Then         'není vybraná skupina:
                 Me.CboPodskupina.Enabled = False
                 Me.CboPodskupina.SelectedIndex = 0
