@@ -449,6 +449,8 @@ Public Class Add_VazbaTecDoc
                 cboModelVozidla.Focus()
             Else
                 ' Zakazat
+                TecDocVyrobceVozidla = -1
+                BtnOK.Enabled = False
                 cboTypVozidla.Enabled = True
                 cboVyrobceVozidla.Enabled = True
                 cboModelVozidla.Enabled = False
@@ -511,6 +513,9 @@ Public Class Add_VazbaTecDoc
 
                 ' Focus
                 ut_Sortimenty.Focus()
+            Else
+                TecDocMotorizaceVozidla = -1
+                BtnOK.Enabled = False
             End If
         Catch
         End Try
