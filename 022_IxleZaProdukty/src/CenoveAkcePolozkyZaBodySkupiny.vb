@@ -169,17 +169,19 @@ Public Class CenoveAkcePolozkyZaBodySkupiny
 
             If s = "Edit" Then
                 ' Reads the first selected row, which is the only one when Edit is enabled.
-                Dim f As New Add_ProduktAkcePolozkaZaBodySkupiny(CType(Me.Grd.Selected.Rows(0).Cells("ID").Value, Integer), Me.iIDAkce, False)
+                Using f As New Add_ProduktAkcePolozkaZaBodySkupiny(CType(Me.Grd.Selected.Rows(0).Cells("ID").Value, Integer), Me.iIDAkce, False)
                 If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Nacist()
                 End If
+                End Using
             ElseIf s = "Add" Then
 
                 ' The new ID is taken before the dialog opens, and True marks the record as new.
-                Dim f As New Add_ProduktAkcePolozkaZaBodySkupiny(NewID("SKLAD_Produkty_Akce_PolozkyZaBody"), Me.iIDAkce, True)
+                Using f As New Add_ProduktAkcePolozkaZaBodySkupiny(NewID("SKLAD_Produkty_Akce_PolozkyZaBody"), Me.iIDAkce, True)
                 If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Nacist()
                 End If
+                End Using
             ElseIf s = "Delete" Then
 
                 ' Any answer other than Yes leaves without deleting.
@@ -213,8 +215,9 @@ Public Class CenoveAkcePolozkyZaBodySkupiny
             ElseIf s = "Export" Then
                 Exporting.DataExporter.ExportGrid(Me.Grd)
             ElseIf s = "Import" Then
-                Dim f As New CenoveAkceImport(Me.iIDAkce)
+                Using f As New CenoveAkceImport(Me.iIDAkce)
                 f.ShowDialog()
+                End Using
                 ' Reloads whatever the import dialog returns.
                 Nacist()
             End If
@@ -229,10 +232,11 @@ Public Class CenoveAkcePolozkyZaBodySkupiny
         Try
             ' Opens the first selected row the same way as Edit. With nothing selected, the
             ' exception from Rows(0) goes to the Catch and no dialog opens.
-            Dim f As New Add_ProduktAkcePolozkaZaBodySkupiny(CType(Me.Grd.Selected.Rows(0).Cells("ID").Value, Integer), Me.iIDAkce, False)
+            Using f As New Add_ProduktAkcePolozkaZaBodySkupiny(CType(Me.Grd.Selected.Rows(0).Cells("ID").Value, Integer), Me.iIDAkce, False)
             If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Nacist()
             End If
+            End Using
         Catch
 
         End Try
