@@ -289,26 +289,29 @@ Public Class CenoveAkcePolozky
         Try
             Select Case e.Tool.Key
                 Case "Kurzy"
-                    Dim fr As New frmPevneKurzyAkce(Me.iIDAkce)
+                    Using fr As New frmPevneKurzyAkce(Me.iIDAkce)
                     ' After the fixed rates change, the menu is rebuilt first so the new rate is
                     ' in place before the grid reloads.
                     If fr.ShowDialog() = Windows.Forms.DialogResult.OK Then
                         Me.NacistMeny()
                         Call Me.Nacist()
                     End If
+                    End Using
                 Case "Edit"
                     ' Uses the first selected row. Edit is enabled only when exactly one row is
                     ' selected.
-                    Dim f As New Add_ProduktAkcePolozka(CInt(Me.Grd.Selected.Rows(0).Cells("ID").Value), Me.iIDAkce, False)
+                    Using f As New Add_ProduktAkcePolozka(CInt(Me.Grd.Selected.Rows(0).Cells("ID").Value), Me.iIDAkce, False)
                     If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                         Me.Nacist()
                     End If
+                    End Using
                 Case "Add"
                     ' A new ID is taken before the dialog opens, and True marks it as a new item.
-                    Dim f As New Add_ProduktAkcePolozka(NETCore.Database.NewID("SKLAD_Produkty_Akce_Polozky"), Me.iIDAkce, True)
+                    Using f As New Add_ProduktAkcePolozka(NETCore.Database.NewID("SKLAD_Produkty_Akce_Polozky"), Me.iIDAkce, True)
                     If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                         Me.Nacist()
                     End If
+                    End Using
                 Case "Delete"
                     If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(822), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                         Rec = New ADODB.Recordset
@@ -330,9 +333,10 @@ Public Class CenoveAkcePolozky
                     Call Core.NETCore.Exporting.DataExporter.ExportGrid(Me.Grd)
 
                 Case "Import"
-                    Dim Importovat_ceny As New CenoveAkceImport(Me.iIDAkce)
+                    Using Importovat_ceny As New CenoveAkceImport(Me.iIDAkce)
                     ' The grid is reloaded whatever result the import dialog returns.
                     Importovat_ceny.ShowDialog()
+                    End Using
 
                     Call Me.Nacist()
 
@@ -347,10 +351,11 @@ Public Class CenoveAkcePolozky
     Private Sub Grd_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grd.DoubleClick
         Try
             ' With no row selected, Rows(0) throws and the exception is ignored.
-            Dim f As New Add_ProduktAkcePolozka(CInt(Me.Grd.Selected.Rows(0).Cells("ID").Value), Me.iIDAkce, False)
+            Using f As New Add_ProduktAkcePolozka(CInt(Me.Grd.Selected.Rows(0).Cells("ID").Value), Me.iIDAkce, False)
             If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Me.Nacist()
             End If
+            End Using
         Catch
 
         End Try
