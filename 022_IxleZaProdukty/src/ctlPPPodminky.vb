@@ -90,10 +90,11 @@ Public Class ctlPPPodminky
             ' The new ID is taken before the dialog opens and handed to it. If the dialog is
             ' cancelled, the list is not reloaded.
             Dim Add As Integer = Database.NewID("SKLAD_Produkty_Akce_SPEC_Podminky")
-            Dim frm As New addPPPodminka(Add, iIDPolozka, iIDAkce, Enums.OpenModeList.Add)
+            Using frm As New addPPPodminka(Add, iIDPolozka, iIDAkce, Enums.OpenModeList.Add)
             If frm.ShowDialog() = DialogResult.OK Then
                 Nacist()
             End If
+            End Using
 
         Catch ee As Exception
             ErrorHandler.HandleErr(ee, MethodBase.GetCurrentMethod)
@@ -105,10 +106,11 @@ Public Class ctlPPPodminky
         Try
 
             Dim Add As Integer = Database.NewID("SKLAD_Produkty_Akce_SPEC_Podminky")
-            Dim frm As addPPPodminkaSkupina = New addPPPodminkaSkupina(Add, iIDPolozka, iIDAkce, Enums.OpenModeList.Add)
+            Using frm As addPPPodminkaSkupina = New addPPPodminkaSkupina(Add, iIDPolozka, iIDAkce, Enums.OpenModeList.Add)
             If frm.ShowDialog = DialogResult.OK Then
                 Nacist()
             End If
+            End Using
 
         Catch ee As Exception
             ErrorHandler.HandleErr(ee, MethodBase.GetCurrentMethod)
@@ -125,15 +127,17 @@ Public Class ctlPPPodminky
             Dim D1 As Double = Val(Grd.Selected.Rows(0).Cells("ID_Typ").Value & "")
 
             If D1 = 0 Then
-                Dim Frm As New addPPPodminka(Grd.SelectedID, iIDPolozka, iIDAkce, Enums.OpenModeList.Edit)
+                Using Frm As New addPPPodminka(Grd.SelectedID, iIDPolozka, iIDAkce, Enums.OpenModeList.Edit)
                 If Frm.ShowDialog = DialogResult.OK Then
                     Nacist()
                 End If
+                End Using
             ElseIf D1 = 1 Then
-                Dim frm As addPPPodminkaSkupina = New addPPPodminkaSkupina(Grd.SelectedID, iIDPolozka, iIDAkce, Enums.OpenModeList.Edit)
+                Using frm As addPPPodminkaSkupina = New addPPPodminkaSkupina(Grd.SelectedID, iIDPolozka, iIDAkce, Enums.OpenModeList.Edit)
                 If frm.ShowDialog = DialogResult.OK Then
                     Nacist()
                 End If
+                End Using
             End If
 
         Catch ee As Exception
