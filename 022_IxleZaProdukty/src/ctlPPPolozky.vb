@@ -67,10 +67,11 @@ Public Class ctlPPPolozky
             ' The new ID is taken before the dialog opens. The grid is reloaded only when the
             ' dialog returns OK.
             NewID = Database.NewID("SKLAD_Produkty_Akce_SPEC_Polozky")
-            Dim frm As New addPPPolozka(NewID, iIDPolozka, iIDAkce, 1)
+            Using frm As New addPPPolozka(NewID, iIDPolozka, iIDAkce, 1)
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Nacist()
             End If
+            End Using
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
@@ -81,10 +82,11 @@ Public Class ctlPPPolozky
         Dim NewID As Integer
         Try
             NewID = Database.NewID("SKLAD_Produkty_Akce_SPEC_Polozky")
-            Dim frm As New addPPPolozkaSluzba(NewID, iIDPolozka, iIDAkce, 1)
+            Using frm As New addPPPolozkaSluzba(NewID, iIDPolozka, iIDAkce, 1)
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Nacist()
             End If
+            End Using
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
@@ -97,15 +99,17 @@ Public Class ctlPPPolozky
             ' row opens no form.
             Select Case CInt(Val(Grd.Selected.Rows(0).Cells("ID_Typ").Value & ""))           'ID_Typ 1=zboží 2=služba
                 Case 2 'Služba
-                    Dim frm As New addPPPolozkaSluzba(Grd.SelectedID, iIDPolozka, iIDAkce, Ixleza.Controls.Enums.OpenModeList.Edit)
+                    Using frm As New addPPPolozkaSluzba(Grd.SelectedID, iIDPolozka, iIDAkce, Ixleza.Controls.Enums.OpenModeList.Edit)
                     If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                         Nacist()
                     End If
+                    End Using
                 Case 1
-                    Dim frm As New addPPPolozka(Grd.SelectedID, iIDPolozka, iIDAkce, Ixleza.Controls.Enums.OpenModeList.Edit)
+                    Using frm As New addPPPolozka(Grd.SelectedID, iIDPolozka, iIDAkce, Ixleza.Controls.Enums.OpenModeList.Edit)
                     If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                         Nacist()
                     End If
+                    End Using
             End Select
 
         Catch ex As Exception
