@@ -223,8 +223,8 @@ Public Class CenoveAkce
             End Select
 
 
-        Catch
-
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
     End Sub
 
