@@ -232,8 +232,8 @@ Public Class CenoveAkcePolozky
                 e.Row.Cells("Akce").Value = e.Row.Cells("Typ").Value & "   (" & Format(NETCore.Database.cSysnum(e.Row.Cells("Sleva").Value & ""), "#0.00") & " %)"
             End If
 
-        Catch
-
+        Catch ex As Exception
+            System.Diagnostics.Trace.WriteLine(ex.ToString())
         End Try
 
     End Sub
