@@ -96,7 +96,9 @@ Partial Class CenoveAkcePolozkyZaBodyKarty
         Dim Appearance12 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim PopupMenuTool6 As Infragistics.Win.UltraWinToolbars.PopupMenuTool = New Infragistics.Win.UltraWinToolbars.PopupMenuTool("mnMena")
         Dim LabelTool4 As Infragistics.Win.UltraWinToolbars.LabelTool = New Infragistics.Win.UltraWinToolbars.LabelTool("LabelTool1")
+        Me.components = New System.ComponentModel.Container
         Me.tbDefault = New Ixleza.Controls.IToolbar()
+        Me.components.Add(Me.tbDefault)
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel1_Fill_Panel = New Infragistics.Win.Misc.UltraPanel()
         Me.Grd = New Core.IxleZaGrid()
@@ -110,6 +112,7 @@ Partial Class CenoveAkcePolozkyZaBodyKarty
         Me.UltraToolbarsDockArea1 = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me.UltraToolbarsDockArea2 = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me.UltraToolbarsManager1 = New Ixleza.Controls.IToolbar()
+        Me.components.Add(Me.UltraToolbarsManager1)
         Me.IxlezaCaptionSublist1 = New Core.IxlezaCaptionSublist()
         Me._CenoveAkcePolozky_Toolbars_Dock_Area_Bottom = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         CType(Me.tbDefault, System.ComponentModel.ISupportInitialize).BeginInit()
