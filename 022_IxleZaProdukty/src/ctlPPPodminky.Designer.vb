@@ -54,7 +54,9 @@ Partial Class ctlPPPodminky
         Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ctlPPPodminky))
         Dim PagingInfo1 As Core.IxleZaGrid.PagingInfo = New Core.IxleZaGrid.PagingInfo
+        Me.components = New System.ComponentModel.Container
         Me.UltraToolbarsManager1 = New Ixleza.Controls.IToolbar
+        Me.components.Add(Me.UltraToolbarsManager1)
         Me.Grd = New Core.IxleZaGrid
         Me._ctlVazaneProdukty_Toolbars_Dock_Area_Top = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
         Me._ctlVazaneProdukty_Toolbars_Dock_Area_Bottom = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
