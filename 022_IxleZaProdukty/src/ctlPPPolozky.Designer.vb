@@ -59,7 +59,9 @@ Partial Class ctlPPPolozky
         Me._ctlVazaneProdukty_Toolbars_Dock_Area_Left = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me._ctlVazaneProdukty_Toolbars_Dock_Area_Right = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me.Grd = New Core.IxleZaGrid()
+        Me.components = New System.ComponentModel.Container
         Me.UltraToolbarsManager1 = New Ixleza.Controls.IToolbar()
+        Me.components.Add(Me.UltraToolbarsManager1)
         CType(Me.Grd, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UltraToolbarsManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
