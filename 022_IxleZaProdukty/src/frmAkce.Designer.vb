@@ -116,7 +116,9 @@ Partial Class frmAkce
         Me.pnImageLarge = New System.Windows.Forms.Panel
         Me.picbox_Image = New Infragistics.Win.UltraWinEditors.UltraPictureBox
         Me._pnImageLarge_Toolbars_Dock_Area_Left = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+        Me.components = New System.ComponentModel.Container
         Me.UltraToolbarsManager1 = New Ixleza.Controls.IToolbar
+        Me.components.Add(Me.UltraToolbarsManager1)
         Me._pnImageLarge_Toolbars_Dock_Area_Right = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
         Me._pnImageLarge_Toolbars_Dock_Area_Bottom = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
         Me._pnImageLarge_Toolbars_Dock_Area_Top = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
@@ -125,6 +127,7 @@ Partial Class frmAkce
         Me.picbox_smallimage = New Infragistics.Win.UltraWinEditors.UltraPictureBox
         Me._pnImageSmall_Toolbars_Dock_Area_Left = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
         Me.UltraToolbarsManager2 = New Ixleza.Controls.IToolbar
+        Me.components.Add(Me.UltraToolbarsManager2)
         Me.picbox_slider = New Infragistics.Win.UltraWinEditors.UltraPictureBox
         Me._pnImageSmall_Toolbars_Dock_Area_Right = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
         Me._pnImageSmall_Toolbars_Dock_Area_Bottom = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
@@ -136,6 +139,7 @@ Partial Class frmAkce
         Me.ILabel1 = New Ixleza.Controls.ILabel
         Me._Panel1_Toolbars_Dock_Area_Left = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
         Me.UltraToolbarsManager3 = New Ixleza.Controls.IToolbar
+        Me.components.Add(Me.UltraToolbarsManager3)
         Me._Panel1_Toolbars_Dock_Area_Right = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
         Me._Panel1_Toolbars_Dock_Area_Bottom = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
         Me._Panel1_Toolbars_Dock_Area_Top = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
