@@ -24,6 +24,7 @@ Public Class CenoveAkceTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Value("DELETE FROM SKLAD_Produkty_Akce_Polozky WHERE ID_Akce > @ID", Posledni)
         Value("DELETE FROM SKLAD_Produkty_Akce_SPEC WHERE IDAkce > @ID", Posledni)
+        Value("DELETE FROM SKLAD_Produkty_Akce_SPEC_Podminky WHERE ID_Akce > @ID", Posledni)
         Value("DELETE FROM SKLAD_Produkty_Akce WHERE ID > @ID", Posledni)
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022G%'")
         Value("DELETE FROM SYSTEM_Kontakty_SeznamKontaktu WHERE ObsahKontaktu LIKE 't022g@%'")
@@ -117,6 +118,25 @@ Public Class CenoveAkceTests
             Dim Rows = Find(Of UltraGrid)(Find(Of Control)(A, "CtlSPECPolozky1"), "Grd").Rows.Cast(Of UltraGridRow)
             Assert.Equal("Při objednání", CStr(Rows.Single(Function(r) CStr(r.Cells("Nazev").Value) = "T022G Objednavka").Cells("Vyhodnocovat").Value))
             Assert.Equal("<nevyhodnocovat>", CStr(Rows.Single(Function(r) CStr(r.Cells("Nazev").Value) = "T022G Bez").Cells("Vyhodnocovat").Value))
+        End Using
+    End Sub
+
+    ''' <summary>An opened action lists its items in the base currency, and a condition names its product even without a brand.</summary>
+    <Fact>
+    Public Sub Akce_ItemsShowCurrencyAndConditionProduct()
+        Dim ID = CInt(Value("INSERT INTO SKLAD_Produkty_Akce (Nazev, Datum_Od, Datum_Do, IDTyp) VALUES ('T022G Mena', '2026-12-01', '2026-12-31', 2); SELECT SCOPE_IDENTITY()"))
+        Dim P = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T022G3', 1); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_Produkty_Akce_Polozky (ID_Akce, ID_Produkt, Cena) VALUES (" & ID & ", @ID, 50)", P)
+        Dim Spec = CInt(Value("INSERT INTO SKLAD_Produkty_Akce_SPEC (IDAkce, Nazev) VALUES (@ID, 'T022G Spec'); SELECT SCOPE_IDENTITY()", ID))
+        Value("INSERT INTO SKLAD_Produkty_Akce_SPEC_Podminky (ID_Akce, ID_Spec, ID_Typ, IDSkupina, Mnozstvi) VALUES (" & ID & ", " & Spec & ", 0, @ID, 2)", P)
+        Using A As New IxleZa.Produkty.frmAkce(ID, False)
+            A.Show()
+            Dim Radek = Find(Of UltraGrid)(Find(Of Control)(A, "CenoveAkcePolozky1"), "Grd").Rows(0)
+            Assert.Equal(Core.NETCore.WorldRegions.Currency.Currency.Zkratka, CStr(Radek.Cells("Mena").Value))
+        End Using
+        Using F As New IxleZa.Produkty.frmPodminenaPolozka(Spec, ID, Ixleza.Controls.Enums.OpenModeList.Edit)
+            F.Show()
+            Assert.StartsWith("T022G3 ", Find(Of UltraGrid)(Find(Of Control)(F, "CtlPPPodminky1"), "Grd").Rows(0).Cells("Polozka").Value & "")
         End Using
     End Sub
 
