@@ -33,13 +33,14 @@ Partial Public Class Karta_Skupiny
 
     ''' <summary>
     ''' An OK close saves only if validation passes; otherwise e.Cancel keeps the form open with the
-    ''' focused field. A Cancel close of a new group removes the row created for it. Any other
-    ''' DialogResult does neither.
+    ''' focused field, as it does after a failed save. A Cancel close of a new group removes the row
+    ''' created for it. Any other DialogResult does neither.
     ''' </summary>
     Private Sub Karta_Skupiny_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If UlozeniSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If

@@ -11,6 +11,7 @@ Imports Core.NETCore.Catalogs
 Partial Public Class Karta_Skupiny
     Inherits Ixleza.Controls.IForm
 
+    Private UlozeniSelhalo As Boolean = False
 
     Sub Ulozit()
 
@@ -22,6 +23,7 @@ Partial Public Class Karta_Skupiny
         System.Windows.Forms.Application.DoEvents()
 
         ' pomocna
+        UlozeniSelhalo = False
         Try
 
             ' Values are joined into the SQL text after CorrectSQLString, some with a length cap
@@ -112,6 +114,7 @@ Partial Public Class Karta_Skupiny
 
 
         Catch ex As Exception
+            UlozeniSelhalo = True
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
