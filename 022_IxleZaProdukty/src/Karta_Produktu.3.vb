@@ -9,6 +9,8 @@ Imports Core.NETCore.UserInterface
 Partial Public Class Karta_Produktu
     Inherits Ixleza.Controls.IForm
 
+    Private UlozeniSelhalo As Boolean = False
+
     Public Sub Ulozit()
         ' DoEvents lets pending painting finish so the wait cursor appears before the blocking
         ' database work.
@@ -21,6 +23,7 @@ Partial Public Class Karta_Produktu
 
         '//Ulozeni karty 
         Dim c As SqlClient.SqlCommand
+        UlozeniSelhalo = False
         Try
             ' The row is keyed on iID only. ID_Typ is always written as 1, and check boxes are
             ' stored as 1 or 0. If either combo has no selected item, SelectedItem.DataValue
@@ -70,8 +73,8 @@ Partial Public Class Karta_Produktu
             ' This is stored separately from the UPDATE, per product ID, after the prices.
             Core.NETCore.Produkty.Produkt.EvidovatSerioveCisla(iID) = ChkVyrobniCisla.Checked
         Catch ex As Exception
-            ' The exception is only reported here and Ulozit returns normally, so the form closes
-            ' even when the save failed.
+            ' The exception is reported here, and FormClosing keeps the form open after it.
+            UlozeniSelhalo = True
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
@@ -156,6 +159,10 @@ Partial Public Class Karta_Produktu
                 '//don't close instantly
                 If ValidateForm() Then
                     Ulozit()
+                    If UlozeniSelhalo Then
+                        e.Cancel = True
+                        DialogResult = DialogResult.None
+                    End If
                 Else
                     e.Cancel = True
                     ' Resetting DialogResult together with e.Cancel keeps the form open so the
