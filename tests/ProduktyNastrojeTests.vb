@@ -78,6 +78,8 @@ Public Class ProduktyNastrojeTests
         Dim Starsi = Karta("T022N3", Znacka:="T022NB", Vytvoreno:="2025-01-01")
         Dim Novejsi = Karta("T022N3", Znacka:="T022NB")
         Dim Produkt = Karta("T022N3-P", Novejsi)
+        ' A product card with the group's number and brand is not a duplicate group card.
+        Dim Stejny = Karta("T022N3", Novejsi, "T022NB")
         Using F As New IxleZa.Produkty.frmMergeGroup
             F.Show()
             Dim Seznam = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(F, "lstKarty")
@@ -89,6 +91,7 @@ Public Class ProduktyNastrojeTests
         End Using
         Assert.Equal(Starsi, CInt(Value("SELECT ID_Parent FROM SKLAD_Produkty WHERE ID=@ID", Produkt)))
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Produkty WHERE ID=@ID", Novejsi)))
+        Assert.Equal(Starsi, CInt(Value("SELECT ID_Parent FROM SKLAD_Produkty WHERE ID=@ID", Stejny)))
     End Sub
 
     <Fact>
