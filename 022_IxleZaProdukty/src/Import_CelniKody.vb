@@ -158,9 +158,9 @@ Public Class Import_CelniKody
             bg.ReportProgress(CtlDataSource1.DataRowsCount, "Dokončeno")
 
         Catch ex As Exception
-            ' The error is caught here, so the worker still completes normally and the summary
-            ' form opens.
+            ' The error is shown here and the run is marked cancelled, so no summary form opens.
             Ixleza.Controls.UI.MsgboxTranslated("Chyba v : " & System.Reflection.MethodBase.GetCurrentMethod.ToString & " " & ex.ToString, MsgBoxStyle.Exclamation, Nothing, "")
+            e.Cancel = True
         End Try
     End Sub
 
@@ -175,6 +175,7 @@ Public Class Import_CelniKody
     Private Sub bg_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bg.RunWorkerCompleted
         Me.Finished = True
         SetTlacitka()
+        If e.Cancelled OrElse e.Error IsNot Nothing Then Exit Sub
         Dim tmp As New Import_CelniSkupinyResult(CtlDataSource1.File, UspesneImporty, IgnorovaneImporty, ChybneImporty)
         Core.NETCore.UserInterface.FormManager.Show(tmp, Me)
     End Sub
