@@ -214,11 +214,11 @@ Partial Class ctlEshopStructure
         btnPasteRoot.SharedPropsInternal.Visible = False
         btnCopyRoot.SharedPropsInternal.Caption = "Kopírovat"
         btnCopyRoot.SharedPropsInternal.Category = "Složka"
-        btnCopyRoot.SharedPropsInternal.Tag = "<LS140#>"
+        btnCopyRoot.SharedPropsInternal.Tag = "<LS:140#>"
         btnCopyRoot.SharedPropsInternal.Visible = False
         btnCutRoot.SharedPropsInternal.Caption = "Vyjmout"
         btnCutRoot.SharedPropsInternal.Category = "Složka"
-        btnCutRoot.SharedPropsInternal.Tag = "<LS141#>"
+        btnCutRoot.SharedPropsInternal.Tag = "<LS:141#>"
         btnCutRoot.SharedPropsInternal.Visible = False
         Appearance3.Image = Global.IxleZa.Produkty.My.Resources.Resources.Rename_16
         btnRenameRoot.SharedPropsInternal.AppearancesSmall.Appearance = Appearance3
