@@ -143,6 +143,17 @@ Public Class ProduktyTests
     End Sub
 
     <Fact>
+    Public Sub ToolsArchivace_FailedRunEndsItsSessionAndLeavesFormReady()
+        Using F As New IxleZa.Produkty.Import_Archivace
+            F.Show()
+            ' Start before a file is read: the run fails and is reported.
+            Assert.NotEmpty(ErrorBoxes(Sub() Find(Of Button)(F, "BtnStart").PerformClick()))
+            Assert.True(Find(Of Button)(F, "BtnStart").Enabled)
+            Assert.False(IsDBNull(Value("SELECT TOP 1 DatumUkonceni FROM IMPORT_Sessions ORDER BY ID DESC")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ImportIdentif_ChosenIdentifiersWritten()
         Dim A = Skupina("T022A", 0)
         Value("UPDATE SKLAD_Produkty SET IdentB='B0' WHERE ID=" & A)
