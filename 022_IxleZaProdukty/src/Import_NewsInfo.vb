@@ -52,12 +52,13 @@ Public Class Import_NewsInfo
     End Sub
 
     Private Sub StartTHR()
+        Dim IDRelace As Integer = -1
 
         Try
 
             ' Runs on the UI thread. The Stop click is only handled because SetProgress calls
             ' Application.DoEvents on every row, and the loop then sees Stopped on its next pass.
-            Dim IDRelace As Integer = NETCore.Import.ImportSessions.CreateSession("Import doplňkových informací", "", CtlDataSource1.File)
+            IDRelace = NETCore.Import.ImportSessions.CreateSession("Import doplňkových informací", "", CtlDataSource1.File)
             Dim Cislo_Skupiny As String = ""
             Dim Cislo_Vyrobce As String = ""
             Dim poradi As Integer = 0
@@ -127,6 +128,8 @@ Public Class Import_NewsInfo
 
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            CtlDataSource1.Close()
+            If IDRelace > 0 Then NETCore.Import.ImportSessions.EndSession(IDRelace, "")
             Started = False
             Stopped = False
             SetProgress()
