@@ -87,8 +87,9 @@ Public Class Import_ProductAtelrBrand
     Private Sub StartTHR()
         Dim cmd As New SqlClient.SqlCommand
         cmd.Connection = Core.NETCore.Database.Connection
+        Dim ImportID As Integer = -1
         Try
-            Dim ImportID As Integer = Core.NETCore.Import.ImportSessions.CreateSession("Import příplatků ke kartám produktů", "", CtlDataSource1.File)
+            ImportID = Core.NETCore.Import.ImportSessions.CreateSession("Import příplatků ke kartám produktů", "", CtlDataSource1.File)
             Dim matcis As String = ""
             Dim SKUPINA As String = ""
             Dim result As String = ""
@@ -160,6 +161,7 @@ Konec:
             Me.SetProgress()
             Me.SetTlacitka()
             CtlDataSource1.Close()
+            If ImportID > 0 Then Core.NETCore.Import.ImportSessions.EndSession(ImportID, "")
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
