@@ -105,11 +105,11 @@ Public Class Import_NewsInfo
 
                 End If
 
-                ' The counter is shown before it is raised. With 10 rows the text goes from "0 z
-                ' 10" to "9 z 10", and the bar's value goes from 0 to 9.
-                SetProgress(CtlDataSource1.DataRowsCount, poradi, "Probíhá import položky " & poradi & " z " & CtlDataSource1.DataRowsCount & "...")
-
+                ' The counter is raised before it is shown. With 10 rows the text goes from "1 z
+                ' 10" to "10 z 10", and the bar's value goes from 1 to 10.
                 poradi += 1
+
+                SetProgress(CtlDataSource1.DataRowsCount, poradi, "Probíhá import položky " & poradi & " z " & CtlDataSource1.DataRowsCount & "...")
 
             Loop
             CtlDataSource1.Close()
