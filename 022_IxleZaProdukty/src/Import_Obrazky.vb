@@ -203,10 +203,10 @@ Public Class Import_Obrazky
                     e = e + 1
                     lblNenalezeno.Text = "Not found products: " & e
                 End If
-                ' The value passed is the zero-based row index before the increment. For 10 rows
-                ' the bar reaches 9 of 10.
-                SetProgress(CtlDataSource1.DataRowsCount, c, "Probíhá nastavení položky " & c & " z " & CtlDataSource1.DataRowsCount & "...")
+                ' The value passed is the number of rows done, counting this one. For 10 rows
+                ' the bar reaches 10 of 10.
                 c = c + 1
+                SetProgress(CtlDataSource1.DataRowsCount, c, "Probíhá nastavení položky " & c & " z " & CtlDataSource1.DataRowsCount & "...")
             End While
 
 EndProcess:
