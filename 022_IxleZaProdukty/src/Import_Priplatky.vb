@@ -247,11 +247,11 @@ Public Class Import_Priplatky
                     End If
                 End If
 
-                ' pocet is zero-based here, so the first row reports 0 of N. It stays within the
+                ' pocet counts this row, so the first row reports 1 of N. It stays within the
                 ' bar's Maximum while the rows read match DataRowsCount.
-                SetProgress(CtlDataSource1.DataRowsCount, pocet, "Probíhá import položky " & pocet & " z " & CtlDataSource1.DataRowsCount & "...")
-
                 pocet += 1
+
+                SetProgress(CtlDataSource1.DataRowsCount, pocet, "Probíhá import položky " & pocet & " z " & CtlDataSource1.DataRowsCount & "...")
             End While
 
             CtlDataSource1.Close()
