@@ -133,11 +133,11 @@ Public Class Import_ProductAtelrBrand
                         Core.NETCore.Produkty.Produkt.AlternativeBrandEnabled(intProductID) = True
                     End If
                 End If
-                ' The counter is shown before it is incremented, so with 100 rows the text runs
-                ' from "0 z 100" to "99 z 100".
-                SetProgress(CtlDataSource1.DataRowsCount, id, "Probíhá import položky " & id & " z " & CtlDataSource1.DataRowsCount & "...")
-
+                ' The counter is shown after it is incremented, so with 100 rows the text runs
+                ' from "1 z 100" to "100 z 100".
                 id = id + 1
+
+                SetProgress(CtlDataSource1.DataRowsCount, id, "Probíhá import položky " & id & " z " & CtlDataSource1.DataRowsCount & "...")
 
 
             Loop
