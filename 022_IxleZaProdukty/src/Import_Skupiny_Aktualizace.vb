@@ -339,11 +339,11 @@ Public Class Import_Skupiny_Aktualizace
 
                 End If
 
-                ' Reported before i is incremented, so the bar runs from 0 to N-1. With 100 rows
-                ' the last one shows "99 z 100" and the bar never reaches Maximum.
-                SetProgress(Me.CtlDataSource1.DataRowsCount, i, "Probíhá import položky " & i & " z " & Me.CtlDataSource1.DataRowsCount & "...")
-
+                ' Reported after i is incremented, so the bar runs from 1 to N. With 100 rows
+                ' the last one shows "100 z 100" and the bar reaches Maximum.
                 i = i + 1
+
+                SetProgress(Me.CtlDataSource1.DataRowsCount, i, "Probíhá import položky " & i & " z " & Me.CtlDataSource1.DataRowsCount & "...")
 
             End While
             Me.CtlDataSource1.Close()
