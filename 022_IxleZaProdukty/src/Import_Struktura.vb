@@ -107,10 +107,10 @@ Public Class Import_Struktura
 
                 Dim ID_Ok As Boolean = Core.NETCore.Produkty.Struktura.Add(SkupinaText, PodskupinaText, SortimentText, NazevText, -1) <> 0
 
-                ' i is the number of rows already done, so with 10 rows the last update shows 9 of
-                ' 10 before the bar is hidden.
-                SetProgress(CtlDataSource1.DataRowsCount, i, "Probíhá import položky " & i & " z " & CtlDataSource1.DataRowsCount & "...")
+                ' i is the number of rows done, this one included, so with 10 rows the last update
+                ' shows 10 of 10 before the bar is hidden.
                 i += 1
+                SetProgress(CtlDataSource1.DataRowsCount, i, "Probíhá import položky " & i & " z " & CtlDataSource1.DataRowsCount & "...")
 
             Loop
         Catch
