@@ -197,10 +197,10 @@ Public Class Import_VazaneProdukty
 
                 End If
 
-                ' i is reported before it is incremented, so with 10 rows the label runs from 0 of
-                ' 10 to 9 of 10.
-                SetProgress(CtlDataSource1.DataRowsCount, i, "Probíhá import položky " & i & " z " & CtlDataSource1.DataRowsCount & "...")
+                ' i is reported after it is incremented, so with 10 rows the label runs from 1 of
+                ' 10 to 10 of 10.
                 i += 1
+                SetProgress(CtlDataSource1.DataRowsCount, i, "Probíhá import položky " & i & " z " & CtlDataSource1.DataRowsCount & "...")
 
             Loop
 
