@@ -139,10 +139,10 @@ Public Class Import_VazaneProdukty_Zbozi
                     End If
                 End If
 
-                ' y is shown before it is incremented, so progress runs from 0 to count-1. With 10
-                ' rows, the last message reads "9 z 10".
-                SetProgress(CtlDataSource1.DataRowsCount, y, "Probíhá import položky " & y & " z " & CtlDataSource1.DataRowsCount & "...")
+                ' y is shown after it is incremented, so progress runs from 1 to count. With 10
+                ' rows, the last message reads "10 z 10".
                 y += 1
+                SetProgress(CtlDataSource1.DataRowsCount, y, "Probíhá import položky " & y & " z " & CtlDataSource1.DataRowsCount & "...")
             Loop
 KONEC:
             CtlDataSource1.Close()
