@@ -56,6 +56,20 @@ Public Class ProduktyImportyTests
     End Sub
 
     <Fact>
+    Public Sub ImportObrazky_SpacedExtensionFoundAndBareNameStoredOnce()
+        Dim A = Skupina("T022I4")
+        Obrazek("T022I4.png")
+        Dim F As New IxleZa.Produkty.Import_Obrazky
+        Find(Of Control)(F, "txtDir").Text = Slozka & "/"
+        ' No name alternatives; the extensions are typed with a space after the separator.
+        Find(Of Control)(F, "txtAlternatives").Text = ""
+        Find(Of Control)(F, "txtExtensions").Text = "jpg; png"
+        ProduktyTests.Importovat(F, "Kod;Znacka;Obrazek;Poradi;Pripona" & vbCrLf & "T022I4;TB022I;T022I4;1;png" & vbCrLf,
+                                 {"cboKod:Kod", "cboVyrobce:Znacka", "cboImage:Obrazek", "cboSortIndex:Poradi", "cboPriponaSouboru:Pripona"})
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM SKLAD_Produkty_Obrazky WHERE ID_Produkt=@ID", A)))
+    End Sub
+
+    <Fact>
     Public Sub ExportObrazky_SelectedPictureSavedAndListed()
         Dim A = Skupina("T022I2")
         Dim ID = Core.Images.BinaryImagesProducts.Insert(Obrazek("zdroj.png"), A, "T022I2.png", "---", 3)
