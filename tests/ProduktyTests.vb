@@ -41,7 +41,7 @@ Public Class ProduktyTests
         Value("DELETE FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt" & Dodavatel)
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy='T022 Dodavatel'")
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022%'")
-        For Each t In {"SKLAD_CIS_Nazvy", "SKLAD_CIS_Sortimenty", "SKLAD_CIS_ProduktoveSkupiny"}
+        For Each t In {"SKLAD_CIS_Nazvy", "SKLAD_CIS_Sortimenty", "SKLAD_CIS_ProduktoveSkupiny", "GLOBAL_CIS_Countries"}
             Value("DELETE FROM " & t & " WHERE Nazev LIKE 'T022%'")
         Next
         System.IO.File.Delete(Soubor)
@@ -230,6 +230,20 @@ Public Class ProduktyTests
         Assert.Equal(12.0, CDbl(Value("SELECT Cena_Prodejni FROM SKLAD_Produkty_Ceny WHERE ID_Hladina=0 AND isnull(ID_Area,-1)=-1 AND ID_Produkt=" & S)))
         Assert.Equal(S & "|12|1", CStr(Value("SELECT CAST(ID_Produkt_Vazany AS varchar) + '|' + CAST(Cena AS varchar) + '|' + CAST(Mnozstvi AS varchar) FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt=" & A)))
         Assert.Equal(1, CInt(Value("SELECT COUNT(*) FROM SKLAD_Produkty_VazaneProdukty WHERE ID_Produkt_Vazany=" & S)))
+    End Sub
+
+    <Fact>
+    Public Sub ImportVazanychKaret_OldLinksRemovedOnceAndCountryOnlyWhenRestricted()
+        Dim A = Skupina("T022A", 0)
+        Value("INSERT INTO GLOBAL_CIS_Countries (SHALPHA2, Nazev) VALUES ('TZ', 'T022 Stat')")
+        Dim F As New IxleZa.Produkty.Import_VazaneProdukty
+        Find(Of CheckBox)(F, "chkDodavatel").Checked = False
+        ' A country is picked, but its restriction stays unchecked.
+        Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboStat").SelectedIndex = 1
+        Importovat(F, "Cislo;Znacka;Kod;Nazev;Cena" & vbCrLf & "T022A;TB022;T022S1;P1;12" & vbCrLf & "T022A;TB022;T022S2;P2;13" & vbCrLf,
+                   {"cbo_CisloSkupiny:Cislo", "cbo_Vyrobce:Znacka", "cbo_PriplatekKod:Kod", "cbo_PriplatekNazev:Nazev", "cbo_PriplatekCena:Cena"}, "chkOdstranitPuvodni")
+        ' Both surcharges of the group's rows stay linked, for any country.
+        Assert.Equal(2, CInt(Value("SELECT COUNT(*) FROM SKLAD_Produkty_VazaneProdukty WHERE ID_StatPrijemce=-1 AND ID_Produkt=" & A)))
     End Sub
 
     <Fact>
