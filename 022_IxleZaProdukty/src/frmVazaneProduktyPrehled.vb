@@ -98,11 +98,13 @@ Public Class frmVazaneProduktyPrehled
                 If frmAdd_VazanyProdukt_Sluzba.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Nacist()
                 End If
+                frmAdd_VazanyProdukt_Sluzba.Dispose()
             ElseIf (typ = 1) Then
                 Dim frmAdd_VazanyProdukt_Zbozi As New AddVazanyProdukt_Zbozi(Grd.Selected.Rows(0).Cells("ID").Value, Grd.Selected.Rows(0).Cells("ID_Produkt").Value, False)
                 If frmAdd_VazanyProdukt_Zbozi.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Nacist()
                 End If
+                frmAdd_VazanyProdukt_Zbozi.Dispose()
             End If
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
