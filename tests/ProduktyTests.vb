@@ -6,7 +6,7 @@ Imports Core.Login.Enums
 ''' product groups from a file (tool tools_Archivace), both ways, the import of the groups'
 ''' identifiers (Import_Identif), the correction of their codes and brands (ImportOprava) and the
 ''' import of the warehouse structure (ImportStrukturaSkladu), the product list by the warehouse
-''' structure (SKLAD_SEZNAM_PODCISEL) and its tree's cut and paste, the group list
+''' structure (SKLAD_SEZNAM_PODCISEL) and its tree's cut and paste and search, the group list
 ''' (SKLAD_SEZNAM_CISEL) and the imports of groups (ImportSkupinProduktu, ImportSkupiny), of
 ''' replacements (ImportNahrad) and of linked surcharges (ImportVazanychKaret); the product card
 ''' (Karta_Produktu) that the list opens, with a new product made through PCLProdukty.
@@ -299,6 +299,20 @@ Public Class ProduktyTests
         End Using
         Assert.Equal(Sk2, CInt(Value("SELECT ID_Parent FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=" & Pod)))
         Assert.Equal(Sk2, CInt(Value("SELECT ID_Skupina FROM SKLAD_Produkty WHERE ID=" & A)))
+    End Sub
+
+    <Fact>
+    Public Sub SkladStrom_SearchLeavesOnlyMatchingGroupsShown()
+        Dim Uroven = Function(Nazev As String) CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev) VALUES (1, 0, '" & Nazev & "'); SELECT SCOPE_IDENTITY()"))
+        Dim Brzdy = Uroven("T022 Brzdy"), Filtry = Uroven("T022 Filtry")
+        ' The product list shows no other cards: the goods root is the tree's only root.
+        Using F As New IxleZa.Produkty.frmList_Produkty
+            F.Show()
+            Dim Koren = Find(Of Ixleza.Controls.ITreeView)(F, "treeStructure").Nodes("-1_L0")
+            Find(Of Control)(F, "txtSearch").Text = "t022 brz"
+            Assert.True(Koren.Nodes(Brzdy & "_L1").Visible)
+            Assert.False(Koren.Nodes(Filtry & "_L1").Visible)
+        End Using
     End Sub
 
     <Fact>
