@@ -4,8 +4,9 @@ Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>
 ''' 022 Produkty's screens that the main window opens: the catalogue structure (SKLAD_STRUKTURA,
-''' frmStruktura) with its groups, subgroups and card counts and its lock tool, and the price
-''' action's info window (frmAkceInfo, opened by 020's ctlInfoPanel_Akce) with the action's items.
+''' frmStruktura) with its groups, subgroups and card counts, its lock tool and its new groups and
+''' subgroups, and the price action's info window (frmAkceInfo, opened by 020's ctlInfoPanel_Akce)
+''' with the action's items.
 ''' </summary>
 <Collection("Start")>
 Public Class ProduktyObrazovkyTests
@@ -43,6 +44,32 @@ Public Class ProduktyObrazovkyTests
             Nastroj(F, "SetLocked")
         End Using
         Assert.Equal(1, CInt(Value("SELECT Locked FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID=@ID", Sk)))
+    End Sub
+
+    ''' <summary>
+    ''' A new group or subgroup given a name that its level already holds is refused with a message;
+    ''' the dialog, then cancelled, leaves no row behind.
+    ''' </summary>
+    <Fact>
+    Public Sub SkladStruktura_NewGroupAndSubgroupOfATakenNameRefused()
+        Dim Sk = CInt(Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev) VALUES (1, 0, 'T022E Sk'); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, ID_Parent, Nazev) VALUES (2, " & Sk & ", 'T022E Pod')")
+        Using F As New IxleZa.Produkty.frmStruktura With {.ModuleKey = "SKLAD_STRUKTURA"}
+            F.Show()
+            Dim Grid = Find(Of UltraGrid)(F, "Grd")
+            Dim Skupina = Radek(Grid, "T022E Sk")
+            Skupina.Selected = True
+            Grid.ActiveRow = Skupina
+            For Each Krok In {("AddGroup", "T022E Sk", "Taková skupina již existuje."), ("AddSubgroup", "T022E Pod", "Taková podskupina již existuje.")}
+                Assert.Equal({Krok.Item3}, ErrorBoxes(Sub() Nastroj(F, Krok.Item1),
+                                                      Sub(d)
+                                                          Find(Of Control)(d, "txtNazev").Text = Krok.Item2
+                                                          d.DialogResult = DialogResult.OK : d.Close()
+                                                          If d.Visible Then d.DialogResult = DialogResult.Cancel : d.Close()
+                                                      End Sub))
+            Next
+        End Using
+        Assert.Equal(2, CInt(Value("SELECT count(*) FROM SKLAD_CIS_ProduktoveSkupiny WHERE ID >= @ID", Sk)))
     End Sub
 
     ''' <summary>Clicks the structure's tool, as its toolbar does.</summary>
