@@ -51,13 +51,12 @@ Partial Public Class frmAdvancedComparator
 
                ' A missing selection throws here and ends in an empty query.
                Dim IDRegionalniceniku As Integer = cboRegionalniCenik.SelectedItem.DataValue
-               ' IIf evaluates both branches. cboSklad needs a selected item even when the
-               ' checkbox is off, or the function returns an empty string. -1 means no warehouse
-               ' filter, because it is tested with > 0 below.
-               Dim IDSklad As Integer = IIf(chkObratkovost_Sklad.Checked, cboSklad.SelectedItem.DataValue, -1)
-               ' The same rule as IDSklad applies here: cboStredisko needs a selected item, and
-               ' -1 disables the filter.
-               Dim IDStredisko As Integer = IIf(chkObratkovost_Stredisko.Checked, cboStredisko.SelectedItem.DataValue, -1)
+               ' cboSklad is read only while its checkbox is on. -1 means no warehouse filter,
+               ' because it is tested with > 0 below.
+               Dim IDSklad As Integer = If(chkObratkovost_Sklad.Checked, cboSklad.SelectedItem.DataValue, -1)
+               ' The same rule as IDSklad applies here: cboStredisko is read only while its
+               ' checkbox is on, and -1 disables the filter.
+               Dim IDStredisko As Integer = If(chkObratkovost_Stredisko.Checked, cboStredisko.SelectedItem.DataValue, -1)
                Dim DatumOd As DateTime = CDate(dtObratyOd.Value)
                Dim DatumDo As DateTime = CDate(dtObratyDo.Value)
 
