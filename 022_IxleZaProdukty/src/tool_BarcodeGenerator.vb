@@ -61,7 +61,7 @@ Public Class tool_BarCodeGenerator
         Dim rc As New ADODB.Recordset
         Try
             ' Single quotes are doubled so the code stays one SQL string literal.
-            rc.Open("SELECT * from SKLAD_Produkty where Kod_Zbozi like '" & Replace(Trim(Cislo), "'", "''") & "' ", CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+            rc.Open("SELECT * from SKLAD_Produkty where Kod_Zbozi = '" & Replace(Trim(Cislo), "'", "''") & "' ", CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If Not rc.EOF Then Return True 'Existuje
             Return False
         Catch
