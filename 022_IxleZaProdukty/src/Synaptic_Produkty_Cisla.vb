@@ -137,9 +137,9 @@ Public Class Synaptic_Produkty_Cisla
             Dim Rst As New ADODB.Recordset
             Dim Cmd As New ADODB.Command
             Cmd.ActiveConnection = Core.CurrentConnection.mdCurrent.ADO
-            Cmd.CommandText = "SELECT * from SKLAD_Produkty where Kod_Zbozi like ? "
+            Cmd.CommandText = "SELECT * from SKLAD_Produkty where Kod_Zbozi = ? "
             ' The size is at least 1, so an entry of only spaces still gets a valid parameter
-            ' length. Any % or _ in the number acts as a LIKE wildcard.
+            ' length.
             Cmd.Parameters.Append(Cmd.CreateParameter("Kod_Zbozi", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Len(Trim(Cislo)), 1), Trim(Cislo)))
             Rst.Open(Cmd, , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If Not Rst.EOF Then
