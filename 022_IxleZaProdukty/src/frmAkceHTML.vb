@@ -149,9 +149,9 @@ Public Class frmAkceHTML
             Dim _data As Byte() = Me.GetImagesBytesFromDB(FileNameURL)
 
             If Not _data Is Nothing Then
-                ' The exported file keeps only the file name from the source URI, so all images of
-                ' one load share the single temporary folder.
-                Dim NewFullPath As String = _CoreFile.ExportToDisc(_data, Me.iTemporaryFolder, GetFileNameFromURI(_Uri))
+                ' The exported file keeps only the unescaped file name from the source URI, so all
+                ' images of one load share the single temporary folder.
+                Dim NewFullPath As String = _CoreFile.ExportToDisc(_data, Me.iTemporaryFolder, System.Uri.UnescapeDataString(GetFileNameFromURI(_Uri)))
 
                 Return New ImageInfoResponse(NewFullPath, ImageInfoResponse.ResponseStatus.ImageCreated)
             End If
@@ -340,7 +340,7 @@ Public Class frmAkceHTML
 
             'nactena cesta ke slozce do URL retezce (ProtocolSeparator "file:///")
             If Trim(Me.iNewFullPath).Length > 0 Then
-                Me.iNewFullURLPath = "file:///" & Replace(_NewFullPath, "\", "/")
+                Me.iNewFullURLPath = New System.Uri(_NewFullPath).AbsoluteUri
             Else
                 Me.iNewFullURLPath = ""
             End If
