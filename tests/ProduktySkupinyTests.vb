@@ -24,6 +24,8 @@ Public Class ProduktySkupinyTests
         Const Nase = " IN (SELECT ID FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022%')"
         Const Produkty = " IN (SELECT ID FROM SKLAD_Produkty WHERE ID_Parent" & Nase & ")"
         Value("DELETE FROM SKLAD_Produkty_Ceny WHERE ID_Produkt" & Produkty & " OR ID_Produkt" & Nase)
+        Value("DELETE FROM SKLAD_Produkty_HTMLDesc_Images WHERE IDProdukt" & Nase)
+        Value("DELETE FROM SKLAD_Produkty_HTMLDesc WHERE IDProdukt" & Nase)
         Value("DELETE FROM SKLAD_Produkty WHERE ID_Parent" & Nase)
         Const Dodavatel = " IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy='T022S Dodavatel')"
         Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt" & Dodavatel)
@@ -122,5 +124,29 @@ Public Class ProduktySkupinyTests
              End Sub)
         Assert.Equal(D, CInt(Value("SELECT ID_Dodavatel FROM SKLAD_Produkty WHERE ID_Parent=" & G)))
         Assert.Equal("T022 Dodatek", CStr(Value("SELECT Nazev_2 FROM SKLAD_Produkty WHERE ID=" & G)))
+    End Sub
+
+    ''' <summary>
+    ''' The group's HTML description: a stored picture whose file name holds a space is written out
+    ''' on opening and stays stored when the description is saved.
+    ''' </summary>
+    <Fact>
+    Public Sub HTMLPopis_PictureWithSpaceInNameKeptOnSave()
+        Dim G = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T022H', 1); SELECT SCOPE_IDENTITY()"))
+        Const Url = "file:///T022/T022%20obr.png"
+        Value("INSERT INTO SKLAD_Produkty_HTMLDesc (IDProdukt, HTMLDesc) VALUES (@ID, '<img src=""" & Url & """>')", G)
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("INSERT INTO SKLAD_Produkty_HTMLDesc_Images (IDProdukt, FileNameURL, FileLenght, FileData) VALUES (@ID, @Url, 3, @Data)", cn)
+            cm.Parameters.AddWithValue("@ID", G)
+            cm.Parameters.AddWithValue("@Url", Url)
+            cm.Parameters.AddWithValue("@Data", New Byte() {1, 2, 3})
+            cm.ExecuteNonQuery()
+        End Using
+        Okna(Sub()
+                 Using F As New IxleZa.Produkty.frmHTMLPopis(G)
+                     F.ShowDialog()
+                 End Using
+             End Sub, Sub(F) F.DialogResult = DialogResult.OK)
+        Assert.Equal("T022 obr.png|3", CStr(Value("SELECT FileName + '|' + CAST(FileLenght AS varchar) FROM SKLAD_Produkty_HTMLDesc_Images WHERE IDProdukt=" & G)))
     End Sub
 End Class
