@@ -180,8 +180,8 @@ Namespace Export.IxlezaNET
         ''' <param name="DateTo">Datum do</param>
         ''' <param name="FilePath">Výstup souboru XML</param>
         Public Shared Sub ExportToIxlezaXML(IDPartner As Integer, DateFrom As DateTime, DateTo As DateTime, FilePath As String)
-            ' Exceptions are caught and not passed on. TaskHide runs on both paths, so the task
-            ' window closes either way.
+            ' Exceptions are shown to the user after TaskHide. TaskHide runs on both paths, so the
+            ' task window closes either way.
             Try
                 Core.NETCore.UserInterface.UI.TaskShow(Nothing, "EDI - Export dat (Vydané doklady) ", "Export dat", "Probíhá export dat do formátu IXLEZA EDI XML")
                 ' Loads all documents of the partner issued between DateFrom and DateTo.
@@ -193,6 +193,7 @@ Namespace Export.IxlezaNET
                 Core.NETCore.UserInterface.UI.TaskHide()
             Catch ex As Exception
                 Core.NETCore.UserInterface.UI.TaskHide()
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
             End Try
         End Sub
 
@@ -213,6 +214,7 @@ Namespace Export.IxlezaNET
                 Core.NETCore.UserInterface.UI.TaskHide()
             Catch ex As Exception
                 Core.NETCore.UserInterface.UI.TaskHide()
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
             End Try
         End Sub
 
