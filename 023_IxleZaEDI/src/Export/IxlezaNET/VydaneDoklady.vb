@@ -94,9 +94,9 @@ Namespace Export.IxlezaNET
                     ' separator, then 5 for VAT. VAT "21" becomes "21,00", and zero VAT is written
                     ' as "00,00" so it also takes 5 characters.
                     If prvek.Value.VAT = "0" Then
-                        sw.Write((RepairPrice(Math.Abs(prvek.Value.UnitPriceAfterDiscount)) & ";00,00").PadLeft(18, " "c))
+                        sw.Write((RepairPrice(Replace(Math.Abs(prvek.Value.UnitPriceAfterDiscount), ".", ",")) & ";00,00").PadLeft(18, " "c))
                     Else
-                        sw.Write(Replace(RepairPrice(Math.Abs(prvek.Value.UnitPriceAfterDiscount)) & ";" & prvek.Value.VAT & ",00", ".", ",").PadLeft(18, " "c))
+                        sw.Write(Replace(RepairPrice(Replace(Math.Abs(prvek.Value.UnitPriceAfterDiscount), ".", ",")) & ";" & prvek.Value.VAT & ",00", ".", ",").PadLeft(18, " "c))
                     End If
                     sw.Write(";")
                     sw.Write(CStr(prvek.Value.Quantity).PadLeft(12, " "c))
@@ -104,9 +104,9 @@ Namespace Export.IxlezaNET
                     sw.Write(";")
                     ' Only this column keeps the sign. Unit price and MO are written as absolute
                     ' values.
-                    sw.Write(RepairPrice(prvek.Value.TotalPriceAfterDiscount).PadLeft(12, " "c))
+                    sw.Write(RepairPrice(Replace(prvek.Value.TotalPriceAfterDiscount, ".", ",")).PadLeft(12, " "c))
                     sw.Write(";")
-                    sw.Write(RepairPrice(Math.Abs(prvek.Value.TotalPriceMC)).PadLeft(12, " "c))
+                    sw.Write(RepairPrice(Replace(Math.Abs(prvek.Value.TotalPriceMC), ".", ",")).PadLeft(12, " "c))
                     sw.Write(";")
                     sw.Write(ControlChars.NewLine)
                 Next prvek
