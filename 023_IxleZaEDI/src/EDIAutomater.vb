@@ -2036,7 +2036,7 @@ Partial Public Class PCL
 
                         If Core.NETCore.Doklady.Prijate.DodaciList.LzePrjmoutNaSklad(DadList) Then
                             If Invoice.Value < 0 And Me.Configuration.ImportNegativeIDSklad > 0 Then
-                                CSI.IDSklad = Me.Configuration.ImportNegativeIDSklad
+                                CSI = New Core.CurrentConnection.CurrentSessionInfo(CSI.IDStredisko, Me.Configuration.ImportNegativeIDSklad)
                             End If
 
                             If Core.NETCore.Doklady.Prijate.Doklad.NaskladnitDoklad(CSI, DadList, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Multi, CSI.IDSklad, CSI.IDStredisko, True, Configuration.ErrorBehavior, Configuration.UpdateBuyPrice, Configuration.UpdateSellPrice) Then
