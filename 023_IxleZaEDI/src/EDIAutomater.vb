@@ -200,7 +200,7 @@ Partial Public Class PCL
         ''' Fetches delivery notes for one branch login from its Web2WS endpoint and creates a
         ''' received document for each. Any exception is logged, sets HasError and ends this branch.
         ''' That includes a connection still failing on the fifth attempt and a non-SUCCESS
-        ''' response. The client is closed in Finally on every path.
+        ''' response. The client is closed (aborted when faulted) in Finally on every path.
         ''' </summary>
         Public Sub ImportDeliveryNotes(ByVal Login As Core.NETCore.Partneri.Dodavatel.Dodavatel.EDILoginData, ByVal CSI As Core.CurrentConnection.CurrentSessionInfo)
             iProtocol &= "Příprava spojení s webovou službou" & vbNewLine
@@ -293,7 +293,9 @@ Partial Public Class PCL
                 iHasError = True
                 Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
             Finally
-                If WS IsNot Nothing Then WS.Close()
+                If WS IsNot Nothing Then
+                    If WS.State = System.ServiceModel.CommunicationState.Faulted Then WS.Abort() Else WS.Close()
+                End If
             End Try
         End Sub
 
@@ -1339,7 +1341,7 @@ Partial Public Class PCL
                         If failCount < 5 Then
                             failCount += 1
                             iProtocol &= "Příprava spojení s webovou službou...Neúspěšný pokus " & failCount & " z 5 - (prodleva opakování 15 sec.)" & vbNewLine
-                            If WS IsNot Nothing Then WS.Close()
+                            If WS IsNot Nothing Then WS.Abort()
                             Threading.Thread.Sleep(15 * 1000)
                         Else
                             Throw ex
@@ -1393,7 +1395,9 @@ Partial Public Class PCL
                 iHasError = True
                 Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
             Finally
-                If WS IsNot Nothing Then WS.Close()
+                If WS IsNot Nothing Then
+                    If WS.State = System.ServiceModel.CommunicationState.Faulted Then WS.Abort() Else WS.Close()
+                End If
             End Try
         End Sub
 
