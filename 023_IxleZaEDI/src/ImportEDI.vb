@@ -891,7 +891,9 @@ Public Class ImportEDI
             ' stay in the lists and are shown.
             MsgboxTranslated("Nastala chyba při pokusu o připojení k webové službě dodavatele. Zkontrolujte prosím správnost nastavení adresy URL.", MsgBoxStyle.Critical, Nothing, "")
         Finally
-            If Not Web2WS Is Nothing Then Web2WS.Close()
+            If Not Web2WS Is Nothing Then
+                If Web2WS.State = System.ServiceModel.CommunicationState.Faulted Then Web2WS.Abort() Else Web2WS.Close()
+            End If
             Web2WS = Nothing
             Core.NETCore.UserInterface.MainForm.GetNew().RaiseProgress()
             If iError = True Then
