@@ -21,8 +21,8 @@ Namespace Export.ProCAD
 
         Public Shared Sub ExportToProcadXML(ByVal IDPartner As Integer, DateFrom As Date, DateTo As Date, ByVal FilePath As String)
 
-            ' Any exception from loading, converting or writing only hides the notice. The caller
-            ' gets no error, and FilePath may be missing or still hold an earlier export.
+            ' Any exception from loading, converting or writing hides the notice and is shown to the
+            ' user; the caller gets no error, and FilePath may be missing or hold an earlier export.
             Try
 
                 UserInterface.UI.TaskShow(Nothing, "EDI - Export dat (Vydané doklady) ", "Export dat", "Probíhá export dat do formátu PROCAD XML")
@@ -40,9 +40,10 @@ Namespace Export.ProCAD
 
                 UserInterface.UI.TaskHide()
 
-            Catch
+            Catch ex As Exception
 
                 UserInterface.UI.TaskHide()
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
             End Try
 
@@ -68,9 +69,10 @@ Namespace Export.ProCAD
 
                 UserInterface.UI.TaskHide()
 
-            Catch
+            Catch ex As Exception
 
                 UserInterface.UI.TaskHide()
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
             End Try
 
@@ -102,9 +104,10 @@ Namespace Export.ProCAD
 
                 UserInterface.UI.TaskHide()
 
-            Catch
+            Catch ex As Exception
 
                 UserInterface.UI.TaskHide()
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
             End Try
 
@@ -127,9 +130,10 @@ Namespace Export.ProCAD
 
                 UserInterface.UI.TaskHide()
 
-            Catch
+            Catch ex As Exception
 
                 UserInterface.UI.TaskHide()
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
             End Try
 
