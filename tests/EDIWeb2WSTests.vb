@@ -63,6 +63,7 @@ Public Class EDIWeb2WSTests
         Value("DELETE FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@ID", Supplier)
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Supplier)
         Value("DELETE FROM SKLAD_Produkty WHERE ID=@ID", Product)
+        Value("DELETE FROM PROVOZOVNY_CIS_Sklady WHERE Name=N'W2W vratky'")
         Directory.Delete(Store, True)
         Ixleza.Controls.TSaver.ActiveLanguage = Language
     End Sub
@@ -221,6 +222,39 @@ Public Class EDIWeb2WSTests
         Assert.Empty(Messages)
         Assert.Equal({Tuple.Create(Product, 3.0)}, Items("W2W-AUTO"))
         Assert.Equal(1, CInt(Value("SELECT isnull(Uzamceno,0) FROM DOKLADY WHERE ID_Kontakt=@ID", Supplier)))
+    End Sub
+
+    ''' <summary>
+    ''' The same task taking negative notes into a warehouse of their own: the service's return note
+    ''' (-1 pc, fetched first) goes there, its next note (3 pcs) still into the centre's warehouse.
+    ''' </summary>
+    <Fact>
+    Public Sub AutomatedTask_OnlyTheNegativeNoteGoesToTheNegativeWarehouse()
+        Dim Centre = Core.NETCore.Strediska.UI.BranchList.First
+        Dim Main = Core.NETCore.Warehouse.Sklady.IDHlavniSkladStrediska(Centre)
+        Dim Negative = CInt(Value("INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Stredisko, Name) VALUES (@ID, N'W2W vratky'); SELECT SCOPE_IDENTITY()", Centre))
+        Value("UPDATE SYSTEM_Kontakty SET EDIAvailability=1, EDIUseStrediskoLogin=1 WHERE ID=@ID", Supplier)
+        Core.NETCore.Partneri.Dodavatel.Dodavatel.EDISupplierWSType(Supplier) = 1
+        Value("INSERT INTO SYSTEM_Kontakty_EDISettings (IDPartner, IDStredisko, Login, Pass) VALUES (@ID, " & Centre & ", N'zak1', N'heslo1')", Supplier)
+        DeliveryNote("W2W-PLUS")
+        Dim Minus As New InterfaceDefinition.RALMETECInformation.DeliveryNote With {.DeliveryNoteID = 2, .Number = "W2W-MINUS", .DateCreated = Date.Today, .CurrencyOfPayment = "CZK", .Value = -40}
+        Minus.Items.Add("MP-100", New InterfaceDefinition.RALMETECInformation.DeliveryNoteItem(1, 1, -1, -1, "MP-100", "MP-100", "", -1, 0, 40, 48, -40, -48, -40, "ks", "Filtr", "", 21, "", ""))
+        Using s = File.Create(Path.Combine(Store, "dodaci", "zak1", "0.xml"))
+            Call New Runtime.Serialization.DataContractSerializer(Minus.GetType).WriteObject(s, Minus)
+        End Using
+        Value("INSERT INTO GLOBAL_Tasks (Popis, IDTaskType, EDI_IDPartner, EDI_IDStredisko, EDI_GetDeliveryNotes, EDI_GetInvoices, EDI_AutoCommit, EDI_DaysBack, EDI_ErrBehavior, EDI_Negative, EDI_NegativeIDSklad) " &
+              "VALUES (N'W2W', 5, @ID, " & Centre & ", 1, 0, 1, 1, 2, 1, " & Negative & ")", Supplier)
+        Core.NETCore.EDI.EDIOnline.SetNew(IxleZa.EDI.PCL.GetInterface)
+        WithoutWindowsContext()
+        Using Tick = CloseBoxes(New List(Of String)), F As New Ixleza.Partneri.frmEDIConfig(Supplier)
+            F.Show()
+            Dim Tasks = Find(Of Ixleza.Partneri.ctlEDIAutomatedTasks)(F, "CtlEDIAutomatedTasks1")
+            Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(Tasks, "Grd").Rows.Single.Selected = True
+            Dim Bar = Tasks.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Tasks)
+            GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {CType(Bar, Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).Tools("RunTask")})
+        End Using
+        Dim Sklady = Core.NETCore.Database.Tabulka("SELECT d.Cislo_Dokladu, k.ID_Sklad FROM DOKLADY d JOIN DOKLADY_Polozky p ON p.ID_Doklad=d.ID JOIN SKLAD_Karty k ON k.ID=p.ID_SkladKarta WHERE d.ID_Kontakt=@ID ORDER BY d.Cislo_Dokladu", "@ID", Supplier)
+        Assert.Equal({"W2W-MINUS " & Negative, "W2W-PLUS " & Main}, Sklady.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
     End Sub
 
     ''' <summary>
