@@ -51,7 +51,7 @@ Public Class Functions
                                 "     as  Closed, " & _
                                 "      ISNULL(DOKLADY.ID_Sklad,-1) as IDSklad, " & _
                                 "     ISNULL(DOKLADY.ID_Stredisko,-1) as IDStredisko, " & _
-                                "     ISNULL(SKLADY.Nazev,'') as NazevSklad, ISNULL(STREDISKA.Nazev,'') as NazevStredisko   " & _
+                                "     ISNULL(SKLADY.Name,'') as NazevSklad, ISNULL(STREDISKA.Nazev,'') as NazevStredisko   " & _
                                 "FROM DOKLADY" & _
                                 "    LEFT JOIN SYSTEM_KONTAKTY ON SYSTEM_KONTAKTY.ID=DOKLADY.ID_Kontakt " & _
                                 " LEFT JOIN (SELECT * FROM a_Ciselnik WHERE CiselnikID=19) Mena1 ON Mena1.ID = DOKLADY.ID_Mena " & _
@@ -345,7 +345,7 @@ Public Class Functions
                                 "     ISNULL(SOUCET.Castka,0 ) as Value , ISNULL(SOUCET.CastkasDPH  ,0) as ValueWithVAT, " & _
                                 "      ISNULL(DOKLADY_Prijemky.ID_Sklad,-1) as IDSklad, " & _
                                 "     ISNULL(DOKLADY_Prijemky.ID_Stredisko,-1) as IDStredisko, " & _
-                                "     ISNULL(SKLADY.Nazev,'') as NazevSklad, ISNULL(STREDISKA.Nazev,'') as NazevStredisko   " & _
+                                "     ISNULL(SKLADY.Name,'') as NazevSklad, ISNULL(STREDISKA.Nazev,'') as NazevStredisko   " & _
                                 "FROM DOKLADY_Prijemky " & _
                                 "    LEFT JOIN SYSTEM_KONTAKTY ON SYSTEM_KONTAKTY.ID=DOKLADY_Prijemky.ID_Objednatel " & _
                                 " LEFT JOIN DOPRAVA_CIS_SeznamDoprav ON DOPRAVA_CIS_SeznamDoprav.ID = DOKLADY_Prijemky.ID_Doprava" & _
