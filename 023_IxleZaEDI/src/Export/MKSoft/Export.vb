@@ -72,6 +72,7 @@ Namespace Export.MKSoft
                 Dim Adresar As New FormatDefinition.Adresar
                 sqlCommand = New SqlCommand(sqlAdresar, NETCore.Database.Connection)
                 SqlDataReader = sqlCommand.ExecuteReader
+                Try
 
                 While SqlDataReader.Read
 
@@ -95,7 +96,9 @@ Namespace Export.MKSoft
 
                 End While
 
+                Finally
                 NETCore.Database.Close(SqlDataReader, sqlCommand)
+                End Try
 
                 RaiseEvent OnProgress(3, 1, "Export dokladů", 4, 2, "Inicializace dat (Faktury)")
 
@@ -162,6 +165,7 @@ Namespace Export.MKSoft
                 Dim Faktury As New FormatDefinition.Faktury
                 sqlCommand = New SqlCommand(sqlFaktury, NETCore.Database.Connection)
                 SqlDataReader = sqlCommand.ExecuteReader
+                Try
 
                 While SqlDataReader.Read
 
@@ -205,7 +209,9 @@ Namespace Export.MKSoft
                                                              Trim(SqlDataReader("ID_Stredisko") & "")))
 
                 End While
+                Finally
                 NETCore.Database.Close(SqlDataReader, sqlCommand)
+                End Try
 
                 ' The account is taken from a preset string for FV goods sales on the session's
                 ' cost centre, not from IDStredisko. The preset is split at "-" and the first part
@@ -261,6 +267,7 @@ Namespace Export.MKSoft
 
                 sqlCommand = New SqlCommand(SqlSelect, NETCore.Database.Connection)
                 SqlDataReader = sqlCommand.ExecuteReader
+                Try
                 While SqlDataReader.Read
 
                     ' This keyed test on Faktury is the only thing that ties posting rows to the
@@ -294,7 +301,9 @@ Namespace Export.MKSoft
 
                     End If
                 End While
+                Finally
                 NETCore.Database.Close(SqlDataReader, sqlCommand)
+                End Try
 
                 Dim XMLdoc As New XmlDocument
                 ' The header uses the seat address for the current session, whatever IDStredisko
