@@ -776,10 +776,11 @@ Namespace Export.MoneyFakturyPrijate
 
                 ' FileMode.Create replaces any existing file. Closing the StreamWriter also closes
                 ' the FileStream under it.
-                Dim result As System.IO.FileStream = New FileStream(File, FileMode.Create)
-                Dim resultSw As System.IO.StreamWriter = New System.IO.StreamWriter(result, System.Text.Encoding.UTF8)
+                Using result As System.IO.FileStream = New FileStream(File, FileMode.Create)
+                Using resultSw As System.IO.StreamWriter = New System.IO.StreamWriter(result, System.Text.Encoding.UTF8)
                 resultSw.Write(xmlstring)
-                resultSw.Close()
+                End Using
+                End Using
 
                 sw.Close()
 
