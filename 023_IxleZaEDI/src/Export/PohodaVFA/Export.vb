@@ -53,9 +53,9 @@ Namespace Export.PohodaVFA
                 Dim strwhere As String = ""
                 ' The four rates come from GLOBAL_DPH_Sazby by IDKey. A missing key makes that
                 ' rate 0.00, and the DPH1 or DPH2 join then sums the zero-rate lines instead. DPH1
-                ' and DPH2 group by ID_Doklad and Sazba. A document with lines at both @Sazba1 and
-                ' @Sazba1B, or at both second rates, comes back as more than one row. So does a
-                ' contact whose state belongs to several groups in the region join. Amount columns
+                ' and DPH2 group by ID_Doklad, so lines at both @Sazba1 and @Sazba1B, or at both
+                ' second rates, are summed into one row. A state in several groups takes its lowest
+                ' group ID in the region join, so each document comes back once. Amount columns
                 ' are forced to 0.0 when Je_Storno is 1. typ and typtext follow ID_DruhDokladu and
                 ' StornoDoklad. Kinds 1 and 6 without storno become issuedInvoice. Kind 1 with
                 ' storno and kind 8 become issuedCreditNotice in the Slovak format and
@@ -131,10 +131,10 @@ Namespace Export.PohodaVFA
                          "isnull(SYSTEM_Kontakty.DIC_2,'') as icDph " & _
                          "FROM Doklady " & _
                          "Left Join " & _
-                         "(SELECT ID_Doklad,Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani from DOKLADY_DPH WHERE Sazba=@Sazba1 OR Sazba=@Sazba1B GROUP BY ID_Doklad,Sazba) DPH1 " & _
+                         "(SELECT ID_Doklad,MAX(Sazba) as Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani from DOKLADY_DPH WHERE Sazba=@Sazba1 OR Sazba=@Sazba1B GROUP BY ID_Doklad) DPH1 " & _
                          "ON DOKLADY.ID=DPH1.ID_Doklad " & _
                          "Left Join " & _
-                         "(SELECT ID_Doklad,Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani from DOKLADY_DPH WHERE Sazba=@Sazba2 OR Sazba=@Sazba2B GROUP BY ID_Doklad,Sazba) DPH2 " & _
+                         "(SELECT ID_Doklad,MAX(Sazba) as Sazba, SUM(Zaklad) as Zaklad, SUM(Dan) as Dan, SUM(sDani) as Sdani from DOKLADY_DPH WHERE Sazba=@Sazba2 OR Sazba=@Sazba2B GROUP BY ID_Doklad) DPH2 " & _
                          "ON DOKLADY.ID=DPH2.ID_Doklad " & _
                          "Left Join " & _
                          "a_Ciselnik Mena on Mena.ID=DOKLADY.ID_Mena " & _
@@ -145,7 +145,7 @@ Namespace Export.PohodaVFA
                          "Left Join " & _
                          "DOKLADY_CIS_FormyUhrady  ON DOKLADY.ID_FormaUhrady = DOKLADY_CIS_FormyUhrady.ID	" & _
                          "Left join SYSTEM_Kontakty ON DOKLADY.ID_Kontakt = SYSTEM_Kontakty.ID " & _
-                         "Left join (SELECT a_Ciselnik_CIS_SkupinyStatu.ID, a_Ciselnik_Staty_Skupiny.ID_Stat FROM a_Ciselnik_CIS_SkupinyStatu JOIN a_Ciselnik_Staty_Skupiny ON a_Ciselnik_CIS_SkupinyStatu.ID = a_Ciselnik_Staty_Skupiny.ID_Skupina) region ON SYSTEM_Kontakty.Stat = region.ID_Stat " & _
+                         "Left join (SELECT MIN(a_Ciselnik_CIS_SkupinyStatu.ID) as ID, a_Ciselnik_Staty_Skupiny.ID_Stat FROM a_Ciselnik_CIS_SkupinyStatu JOIN a_Ciselnik_Staty_Skupiny ON a_Ciselnik_CIS_SkupinyStatu.ID = a_Ciselnik_Staty_Skupiny.ID_Skupina GROUP BY a_Ciselnik_Staty_Skupiny.ID_Stat) region ON SYSTEM_Kontakty.Stat = region.ID_Stat " & _
                          "WHERE ID_TypDokladu=2 AND (ID_DruhDokladu = 1 OR ID_DruhDokladu = 8 " & IIf(Settings.Export.Pohoda.Shared.ParagonyMeziFaktury = True, " OR ID_DruhDokladu=" & CStr(6), "") & " ) " & _
                         IIf(IDStredisko > -1, " AND DOKLADY.ID_Stredisko=" & CStr(IDStredisko) & " ", "") & " ) DTBL "
                 ' A non-empty DokladOd switches the filter to a document-number range and ignores
