@@ -275,6 +275,26 @@ Public Class EDITests
     End Sub
 
     ''' <summary>
+    ''' Pohoda's receipts: a receipt with lines at both reduced rates (12 % and a second one of 10 %) is written
+    ''' once, with their bases and taxes summed in the reduced-rate fields.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportToOtherIS_PohodaWritesAReceiptWithBothReducedRatesSummed()
+        Value("INSERT INTO GLOBAL_DPH_Sazby (IDKey, Hodnota) VALUES (5, 10)")
+        Try
+            Dim ID = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, Cislo_Dokladu, Castka, ID_Mena, Datum) VALUES (2, 6, 'EDITEST-P1', 167, 1, '20260615'); SELECT SCOPE_IDENTITY()"))
+            Value("INSERT INTO DOKLADY_DPH (ID_Doklad, Sazba, Zaklad, Dan, SDani) VALUES (@ID, 12, 100, 12, 112), (@ID, 10, 50, 5, 55)", ID)
+            Dim FileName = TempFile(".xml")
+            Export(IxleZa.EDI.Export.ExportType.PohodaVydaneParagonyXML, New Date(2026, 6, 1), New Date(2026, 6, 30), FileName, Function() File.ReadAllText(FileName).Contains("</dat:dataPack>"))
+            Dim Prodejka = XDocument.Load(FileName).Descendants.Single(Function(x) x.Name.LocalName = "numberRequested" AndAlso x.Value = "EDITEST-P1").Parent.Parent.Parent
+            Dim Souhrn = Prodejka.Descendants.Single(Function(x) x.Name.LocalName = "homeCurrency")
+            Assert.Equal({"150", "17", "167"}, {"priceLow", "priceLowVAT", "priceLowSum"}.Select(Function(n) Souhrn.Elements.Single(Function(x) x.Name.LocalName = n).Value))
+        Finally
+            Value("DELETE FROM GLOBAL_DPH_Sazby WHERE IDKey=5")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' ExportToOtherIS from the main window, with no export type saved: the window opens on its default
     ''' (Helios Orange), and its buttons follow it (that system's export takes no file).
     ''' </summary>
