@@ -295,6 +295,23 @@ Public Class EDITests
     End Sub
 
     ''' <summary>
+    ''' IxleZa EDI of issued documents: the documents chosen in 052's list, and a partner's documents of a period,
+    ''' are written to the file with the invoice.
+    ''' </summary>
+    <Fact>
+    Public Sub IxlezaEDI_TheChosenInvoicesAndAPartnersInvoicesOfAPeriodAreWritten()
+        Dim IDPartner = Partner()
+        Dim ID = Invoice("EDITEST12", "99000012", 1210, New Date(2026, 5, 20))
+        Value("UPDATE DOKLADY SET ID_Mena_Cizi=1, ID_Sklad=1, ID_Kontakt=" & IDPartner & " WHERE ID=@ID", ID)
+        Dim Vybrane = TempFile(".xml"), Obdobi = TempFile(".xml")
+        IxleZa.EDI.Export.IxlezaNET.VydaneDoklady.ExportToIxlezaXML(New List(Of Integer) From {ID}, Vybrane)
+        IxleZa.EDI.Export.IxlezaNET.VydaneDoklady.ExportToIxlezaXML(IDPartner, New Date(2026, 5, 1), New Date(2026, 5, 31), Obdobi)
+        For Each f In {Vybrane, Obdobi}
+            Assert.Equal({"EDITEST12"}, XDocument.Load(f).Descendants("Invoice").Select(Function(x) x.Attribute("Number").Value))
+        Next
+    End Sub
+
+    ''' <summary>
     ''' ExportToOtherIS from the main window, with no export type saved: the window opens on its default
     ''' (Helios Orange), and its buttons follow it (that system's export takes no file).
     ''' </summary>
