@@ -80,6 +80,7 @@ Public Class frmPevneKurzyAkce
                 Next
 
             Catch ex As Exception
+                Me.DialogResult = Windows.Forms.DialogResult.None
                 Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
             End Try
         Finally
@@ -99,11 +100,12 @@ Public Class frmPevneKurzyAkce
 
     ''' <summary>
     ''' Saving happens only when the dialog closes with OK. Closing with Storno or the window's
-    ''' close button discards all edits, and the form still closes if saving fails.
+    ''' close button discards all edits; if saving fails, the form stays open.
     ''' </summary>
     Private Sub ctlPevneKurzy_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             Ulozit()
+            If Me.DialogResult <> Windows.Forms.DialogResult.OK Then e.Cancel = True
         End If
     End Sub
 End Class
