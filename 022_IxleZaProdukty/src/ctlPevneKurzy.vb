@@ -103,6 +103,7 @@ Public Class ctlPevneKurzy
                 Next
 
             Catch ex As Exception
+                Me.DialogResult = Windows.Forms.DialogResult.None
                 ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
             End Try
 
@@ -126,7 +127,10 @@ Public Class ctlPevneKurzy
 
     Private Sub ctlPevneKurzy_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Saving runs only for OK; Storno or closing the window discards the edits. Errors in
-        ' Ulozit are handled there, so the form still closes.
-        If Me.DialogResult = Windows.Forms.DialogResult.OK Then Me.Ulozit()
+        ' Ulozit are handled there, and the form stays open.
+        If Me.DialogResult = Windows.Forms.DialogResult.OK Then
+            Me.Ulozit()
+            If Me.DialogResult <> Windows.Forms.DialogResult.OK Then e.Cancel = True
+        End If
     End Sub
 End Class
