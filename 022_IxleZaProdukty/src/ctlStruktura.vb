@@ -699,24 +699,20 @@ Partial Public Class ctlStruktura
             Select Case e.Node.Level
                 Case 0
                     MsgboxTranslated(Translator.LocalizedString(833), MsgBoxStyle.Information, Nothing, "")
-                Case 1
-                    NETCore.Produkty.Struktura.NazevSkupiny(Val(e.Node.Key)) = e.CurrentValue
-                Case 2
-                    NETCore.Produkty.Struktura.NazevPodskupiny(Val(e.Node.Key)) = e.CurrentValue
-                Case 3
-                    NETCore.Produkty.Struktura.NazevSortimentu(Val(e.Node.Key)) = e.CurrentValue
+                Case Else
+                    UlozitNazev(e.Node, e.CurrentValue)
             End Select
         End If
 
     End Sub
-    Private Sub UlozitNazev(ByVal node As UltraTreeNode)
+    Private Sub UlozitNazev(ByVal node As UltraTreeNode, ByVal Nazev As Object)
         Select Case node.Level
             Case 1
-                NETCore.Produkty.Struktura.NazevSkupiny(Val(node.Key)) = node.Cells("Nazev").Value
+                NETCore.Produkty.Struktura.NazevSkupiny(Val(node.Key)) = Nazev
             Case 2
-                NETCore.Produkty.Struktura.NazevPodskupiny(Val(node.Key)) = node.Cells("Nazev").Value
+                NETCore.Produkty.Struktura.NazevPodskupiny(Val(node.Key)) = Nazev
             Case 3
-                NETCore.Produkty.Struktura.NazevSortimentu(Val(node.Key)) = node.Cells("Nazev").Value
+                NETCore.Produkty.Struktura.NazevSortimentu(Val(node.Key)) = Nazev
         End Select
     End Sub
     Private Function VybraneUzly() As System.Collections.Generic.List(Of UltraTreeNode)
@@ -744,7 +740,7 @@ Partial Public Class ctlStruktura
                 Dim bylaEditace As Boolean = treeStructure.SelectedNodes(0).Cells("Nazev").IsInEditMode
                 treeStructure.SelectedNodes(0).Cells("Nazev").EndEdit(True)
                 treeStructure.SelectedNodes(0).Cells("Nazev").AllowEdit = AllowCellEdit.Disabled
-                If bylaEditace Then UlozitNazev(treeStructure.SelectedNodes(0))
+                If bylaEditace Then UlozitNazev(treeStructure.SelectedNodes(0), treeStructure.SelectedNodes(0).Cells("Nazev").Value)
             End If
         End If
     End Sub
