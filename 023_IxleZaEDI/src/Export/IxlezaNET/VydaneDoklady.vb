@@ -94,9 +94,9 @@ Namespace Export.IxlezaNET
                     ' separator, then 5 for VAT. VAT "21" becomes "21,00", and zero VAT is written
                     ' as "00,00" so it also takes 5 characters.
                     If prvek.Value.VAT = "0" Then
-                        sw.Write((RepairPrice(Replace(Math.Abs(prvek.Value.UnitPriceAfterDiscount), ".", ",")) & ";00,00").PadLeft(18, " "c))
+                        sw.Write((RepairPrice(Math.Abs(prvek.Value.UnitPriceAfterDiscount)) & ";00,00").PadLeft(18, " "c))
                     Else
-                        sw.Write(Replace(RepairPrice(Replace(Math.Abs(prvek.Value.UnitPriceAfterDiscount), ".", ",")) & ";" & prvek.Value.VAT & ",00", ".", ",").PadLeft(18, " "c))
+                        sw.Write(Replace(RepairPrice(Math.Abs(prvek.Value.UnitPriceAfterDiscount)) & ";" & prvek.Value.VAT & ",00", ".", ",").PadLeft(18, " "c))
                     End If
                     sw.Write(";")
                     sw.Write(CStr(prvek.Value.Quantity).PadLeft(12, " "c))
@@ -104,9 +104,9 @@ Namespace Export.IxlezaNET
                     sw.Write(";")
                     ' Only this column keeps the sign. Unit price and MO are written as absolute
                     ' values.
-                    sw.Write(RepairPrice(Replace(prvek.Value.TotalPriceAfterDiscount, ".", ",")).PadLeft(12, " "c))
+                    sw.Write(RepairPrice(prvek.Value.TotalPriceAfterDiscount).PadLeft(12, " "c))
                     sw.Write(";")
-                    sw.Write(RepairPrice(Replace(Math.Abs(prvek.Value.TotalPriceMC), ".", ",")).PadLeft(12, " "c))
+                    sw.Write(RepairPrice(Math.Abs(prvek.Value.TotalPriceMC)).PadLeft(12, " "c))
                     sw.Write(";")
                     sw.Write(ControlChars.NewLine)
                 Next prvek
@@ -116,7 +116,7 @@ Namespace Export.IxlezaNET
                 ' The sum row leaves the first four columns blank at their widths. It puts the
                 ' summed quantity under Mnozstvi and the document total under Celkem. For example,
                 ' Pocet 7 becomes "7,00" right-aligned to 12 characters.
-                sw.Write(sumrow & ";                    ;                                        ;            ;     ;" & String.Concat(Pocet, ",00").PadLeft(12, " "c) & ";" & RepairPrice(Replace(doklad.Value, ".", ",")).PadLeft(12, " "c) & ";            ;")
+                sw.Write(sumrow & ";                    ;                                        ;            ;     ;" & String.Concat(Pocet, ",00").PadLeft(12, " "c) & ";" & RepairPrice(doklad.Value).PadLeft(12, " "c) & ";            ;")
             Next doklad
 
             Finally
@@ -129,9 +129,11 @@ Namespace Export.IxlezaNET
         ''' <summary>
         ''' Makes a comma-decimal string end with at least two decimals: "12" gives "12,00" and
         ''' "12,5" gives "12,50". "12,50" and "12,505" stay as they are. The substring starts at the
-        ''' comma, so a length of 2 means one decimal digit. An empty string becomes ",00".
+        ''' comma, so a length of 2 means one decimal digit. An empty string becomes ",00". A dot
+        ''' decimal is first turned into a comma, so "12.5" also gives "12,50".
         ''' </summary>
         Public Shared Function RepairPrice(retezec As String) As String
+            retezec = Replace(retezec, ".", ",")
             If retezec.Contains(",") = False Then
                 retezec = retezec & ",00"
             ElseIf retezec.Substring(retezec.IndexOf(",")).Length = 2 Then
