@@ -120,13 +120,13 @@ Public Class Export
                 ' The number range compares cislo as text, not as a number, so "100" sorts before
                 ' "99" and falls inside the range "1".."2". When DokladOd is set, the date range
                 ' is ignored entirely. The number range also sorts the output by cislo.
-                DB_Query_WHERE = "WHERE cislo >= @DokladOd AND cislo <= @DokladDo order by cislo asc "
+                DB_Query_WHERE = "WHERE cislo >= @DokladOd AND (@DokladDo = '' OR cislo <= @DokladDo) order by cislo asc "
             Else
                 ' When no number range is given, filtering is by date only. Both days are
                 ' inclusive: the bounds run from 00:00:00 on DatumOd to 23:59:59 on DatumDo. A
-                ' date left at its default of Nothing becomes 1.1.0001. This branch has no ORDER
+                ' date left at its default of Nothing leaves that end of the range open. This branch has no ORDER
                 ' BY, so invoices come out in whatever order the server returns them.
-                DB_Query_WHERE = "WHERE Datum>='" & Format(DatumOd, "dd.MM.yyyy") & " 00:00:00' AND Datum<='" & Format(DatumDo, "dd.MM.yyyy") & " 23:59:59'"
+                DB_Query_WHERE = "WHERE Datum>=@DatumOd AND Datum<=@DatumDo"
             End If
 
 
@@ -137,14 +137,18 @@ Public Class Export
             ' Database.Connection must already be open; ExecuteReader throws on a closed
             ' SqlConnection.
             SqlCom = New SqlCommand(SqlQuery, Database.Connection)
-            ' The parameters are added only in the number-range branch, because only that WHERE
-            ' references @DokladOd and @DokladDo. Both values are trimmed, and an empty DokladDo
-            ' is sent as an empty string.
+            ' The number parameters are added only in the number-range branch and the date
+            ' parameters only in the date branch, because each WHERE references only its own.
+            ' Both numbers are trimmed, and an empty DokladDo is sent as an empty string, which
+            ' leaves the upper bound open.
             If DokladOd <> "" Then
                 SqlCom.Parameters.AddWithValue("@DokladOd", Trim(DokladOd))
                 SqlCom.Parameters.AddWithValue("@DokladDo", Trim(DokladDo))
+            Else
+                SqlCom.Parameters.AddWithValue("@DatumOd", If(DatumOd = Nothing, System.Data.SqlTypes.SqlDateTime.MinValue.Value, DatumOd.Date))
+                SqlCom.Parameters.AddWithValue("@DatumDo", If(DatumDo = Nothing, System.Data.SqlTypes.SqlDateTime.MaxValue.Value, DatumDo.Date.AddSeconds(86399)))
             End If
-            Dim SqlRead As SqlDataReader = SqlCom.ExecuteReader
+            Using SqlRead As SqlDataReader = SqlCom.ExecuteReader
 
             Dim DatumFakturace As New Date
             Dim DatumVystaveni As New Date
@@ -223,6 +227,7 @@ Public Class Export
 
 
             End While
+            End Using
 
             ' The whole file is built in memory and written only at the end. A failure while
             ' reading or formatting therefore leaves any existing target file untouched.
@@ -751,7 +756,7 @@ Public Class Export
 
         End While
 
-        GetHeaderPriceInvoicePLN = UtilsNumeric.Round(PriceHead + VatEur, Utils.Enums.RoundStyle.Cislo, Utils.Enums.RoundType._2des).Cislo_Zaokrouhlene + UtilsNumeric.Round(VatEur, Utils.Enums.RoundStyle.Cislo, Utils.Enums.RoundType._2des).Cislo_Zaokrouhlene
+        GetHeaderPriceInvoicePLN = UtilsNumeric.Round(PriceHead * Kurz, Utils.Enums.RoundStyle.Cislo, Utils.Enums.RoundType._2des).Cislo_Zaokrouhlene + UtilsNumeric.Round(VatEur * Kurz, Utils.Enums.RoundStyle.Cislo, Utils.Enums.RoundType._2des).Cislo_Zaokrouhlene
 
 
     End Function
