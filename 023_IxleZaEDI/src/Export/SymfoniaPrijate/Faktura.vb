@@ -400,8 +400,9 @@ Namespace Export.SymfoniaPrijate
 
         Public Property PuvodniDokladDatum As Date
             Get
-                ' Throws InvalidCastException if the setter has never run, because CDate cannot
+                ' Returns the default Date if the setter has never run, because CDate cannot
                 ' parse the initial empty string.
+                If String.IsNullOrEmpty(Me.iPuvodniDokladDatum) Then Return Nothing
                 Return CDate(Me.iPuvodniDokladDatum)
             End Get
             Set(ByVal value As Date)
