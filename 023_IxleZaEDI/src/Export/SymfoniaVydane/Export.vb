@@ -33,6 +33,10 @@ Public Class Export
     Public Function ExportToXML(IDStredisko As Integer, File As String, DruhDokladu As Core.NETCore.Doklady.Vydane.Enums.Druhy, Optional DatumOd As Date = Nothing, Optional DatumDo As Date = Nothing, Optional DokladOd As String = "", Optional DokladDo As String = "") As IxleZa.EDI.Export.Export.ExportResponse
         Dim FilterClear As Boolean = False
         RaiseEvent OnProgress(3, 1, "Export dokladů", 2, 1, "Inicializace dat")
+        Dim Drw As SqlClient.SqlDataReader = Nothing
+        Dim Drw2 As SqlClient.SqlDataReader = Nothing
+        Dim Drw3 As SqlClient.SqlDataReader = Nothing
+        Dim Drw3p As SqlClient.SqlDataReader = Nothing
         Try
             ' Rates are looked up by IDKey 1, 2, 4 and 5 and default to 0.00 when missing. DPH1
             ' and DPH2 each accept two rates. Only issued documents (ID_TypDokladu 2) that are not
@@ -144,7 +148,7 @@ Public Class Export
             ' query text does not use them.
             SqlDbConn.Parameters.AddWithValue("@DokladOd", Trim(DokladOd))
             SqlDbConn.Parameters.AddWithValue("@DokladDo", Trim(DokladDo))
-            Dim Drw As SqlClient.SqlDataReader = SqlDbConn.ExecuteReader
+            Drw = SqlDbConn.ExecuteReader
             Dim Datum As Date
             Dim DatumDuzp As Date
             Dim Splatnost As Date
@@ -182,11 +186,11 @@ Public Class Export
             SqlDbConn2.Connection = Connection
             For Each Fak As Faktura In Faktury.Colection
                 ' This adds one Polozka per DOKLADY_DPH row of the document, for every rate, not
-                ' only the two summed in the main query. A NULL ID_Mena_Cizi makes CInt throw.
+                ' only the two summed in the main query. A NULL ID_Mena_Cizi is passed as 0.
                 SqlDbConn2.CommandText = "select Doklady_Dph.*, DOKLADY.Kurz2 as Kurz2 , DOKLADY.Mena, DOKLADY.ID_Mena_Cizi as IDMenaCizi, Mena.Val_2 as MenaCizi  from DOKLADY_DPH left join DOKLADY on Doklady.ID = DOKLADY_DPH.ID_Doklad left join a_Ciselnik Mena on Mena.ID = DOKLADY.ID_Mena_Cizi where DOKLADY_DPH.ID_Doklad = " & Fak.FakturaID
-                Dim Drw2 As SqlClient.SqlDataReader = SqlDbConn2.ExecuteReader
+                Drw2 = SqlDbConn2.ExecuteReader
                 While Drw2.Read
-                    Fak.Polozky.Add(New Polozka(cSysnum(Trim(Drw2("Sazba") & "")), cSysnum(Trim(Drw2("Zaklad") & "")), cSysnum(Trim(Drw2("Dan") & "")), cSysnum(Trim(Drw2("SDani") & "")), cSysnum(Trim(Drw2("Zaklad_Cizi") & "")), cSysnum(Trim(Drw2("Dan_Cizi") & "")), cSysnum(Trim(Drw2("SDani_Cizi") & "")), cSysnum(Trim(Drw2("Kurz2") & "")), CInt(Trim(Drw2("IDMenaCizi") & "")), Trim(Drw2("MenaCizi") & "")))
+                    Fak.Polozky.Add(New Polozka(cSysnum(Trim(Drw2("Sazba") & "")), cSysnum(Trim(Drw2("Zaklad") & "")), cSysnum(Trim(Drw2("Dan") & "")), cSysnum(Trim(Drw2("SDani") & "")), cSysnum(Trim(Drw2("Zaklad_Cizi") & "")), cSysnum(Trim(Drw2("Dan_Cizi") & "")), cSysnum(Trim(Drw2("SDani_Cizi") & "")), cSysnum(Trim(Drw2("Kurz2") & "")), CInt(Val(Drw2("IDMenaCizi") & "")), Trim(Drw2("MenaCizi") & "")))
                 End While
                 Drw2.Close()
             Next
@@ -200,7 +204,7 @@ Public Class Export
                     ' their items. If several originals are found, only the first row read is
                     ' used.
                     SqlDbConn3.CommandText = "select DOKLADY.Cislo_Dokladu as Cislo_Dokladu,DOKLADY.Datum as datum from DOKLADY_Polozky  left join DOKLADY on DOKLADY.ID = DOKLADY_Polozky.ID_Doklad_2  where not DOKLADY.Cislo_Dokladu is null  and  DOKLADY_Polozky.id_doklad = " & Fak.FakturaID & " group by DOKLADY.Cislo_Dokladu,DOKLADY.Datum "
-                    Dim Drw3 As SqlClient.SqlDataReader = SqlDbConn3.ExecuteReader
+                    Drw3 = SqlDbConn3.ExecuteReader
                     If Drw3.Read Then
                         Fak.PuvodniDoklad = Trim(Drw3("Cislo_Dokladu")) & " "
                         Fak.PuvodniDokladDatum = Trim(Drw3("datum")) & " "
@@ -211,7 +215,7 @@ Public Class Export
                 ' decides the description, register type and revenue account for the whole
                 ' invoice. The stored value carries a trailing space.
                 SqlDbConn3.CommandText = "select top 1 id_Produkt from DOKLADY_Polozky where id_doklad = " & Fak.FakturaID
-                Dim Drw3p As SqlClient.SqlDataReader = SqlDbConn3.ExecuteReader
+                Drw3p = SqlDbConn3.ExecuteReader
                 If Drw3p.Read Then
                     Fak.TypPolozky = Trim(Drw3p("id_Produkt")) & " "
                 End If
@@ -260,7 +264,7 @@ Public Class Export
 
                 '8
                 Select Case Faktury.Item(I).Typ.Trim
-                    Case "FW"
+                    Case "FW", "Opravný daňový doklad"
                         Response.Append("")      '8
                         Response.Append("|")
                         Response.Append("")  '9
@@ -438,7 +442,7 @@ Public Class Export
 
                         '8
                         Select Case Faktury.Item(I).Typ.Trim
-                            Case "FW"
+                            Case "FW", "Opravný daňový doklad"
                                 Response.Append("")      '8
                                 Response.Append("|")
                                 Response.Append("")  '9
@@ -662,6 +666,10 @@ Public Class Export
         Catch ex As Exception
             ' Any exception, even one from a single row, aborts the whole export. The message is
             ' the full exception text.
+            If Drw3p IsNot Nothing AndAlso Not Drw3p.IsClosed Then Drw3p.Close()
+            If Drw3 IsNot Nothing AndAlso Not Drw3.IsClosed Then Drw3.Close()
+            If Drw2 IsNot Nothing AndAlso Not Drw2.IsClosed Then Drw2.Close()
+            If Drw IsNot Nothing AndAlso Not Drw.IsClosed Then Drw.Close()
             Return New IxleZa.EDI.Export.Export.ExportResponse(False, ex.ToString)
         End Try
     End Function
@@ -680,8 +688,9 @@ Public Class Export
         While Drw.Read
             Total += Trim(Drw("Cena_Celkem_PoSleve_Cizi"))
         End While
+        Drw.Close()
 
-        Return Round(Total + VatEur).Cislo_Zaokrouhlene + Round(VatEur).Cislo_Zaokrouhlene
+        Return Round(Total + VatEur).Cislo_Zaokrouhlene
     End Function
 
     Private Function GetHeaderPriceInvoicePLNNetto(ByVal ID As Integer, ByVal Kurz As Double) As Double
@@ -693,6 +702,7 @@ Public Class Export
         While Drw.Read
             Total += Trim(Drw("Cena_Celkem_PoSleve_Cizi"))
         End While
+        Drw.Close()
 
         ' The foreign total is rounded before Kurz is applied, and the product is rounded again.
         Return Round(Round(Total).Cislo_Zaokrouhlene * Kurz).Cislo_Zaokrouhlene
@@ -709,6 +719,7 @@ Public Class Export
             ' sum once as the two functions above do.
             Total += Round(Trim(Drw("Cena_Celkem_PoSleve_Cizi"))).Cislo_Zaokrouhlene
         End While
+        Drw.Close()
 
         Return Round(Total).Cislo_Zaokrouhlene
     End Function
