@@ -52,7 +52,7 @@ Public Class Faktura
     Private iVOdpocetSDph As Double = 0
     Private iFakturaID As Integer = -1
     Private iPuvodniDoklad As String = ""
-    Private iPuvodniDokladDatum As String = ""
+    Private iPuvodniDokladDatum As Date = Nothing
     Private iZkratkaStat As String = ""
     Private iZkratkaKontakt As String = ""
 
