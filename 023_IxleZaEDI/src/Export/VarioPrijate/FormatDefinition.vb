@@ -432,7 +432,7 @@ Public Class FormatDefinition
             Me.iTypFaktury = _TypFA
             Me.iTypText = _TypText
             Me.iZmenaID = 1
-            Me.iDatumVytvoreni = Now
+            Me.iDatumVytvoreni = _DatumVytvoreni
             Me.iPredkontace = _Predkontace
             Me.iUcetniJednotka = _UcetniJednotka
             ' Each invoice starts with its own empty split list, so Rozuctovani is never Nothing
