@@ -17,6 +17,9 @@ Namespace ADOX
     End Interface
 
     Public Class Catalog
+        ''' <summary>The connection that Create opened to the new file; none here, as Create refuses.</summary>
+        Public Property ActiveConnection As Object
+
         ''' <summary>Creates a Jet database file from an OLE DB connection string.</summary>
         Public Function Create(ByVal ConnectString As String) As Object
             Throw New PlatformNotSupportedException("Databázový stroj Microsoft Jet (Access) zde není k dispozici: " & ConnectString)

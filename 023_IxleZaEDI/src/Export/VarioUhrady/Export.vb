@@ -16,6 +16,8 @@ Public Class Export
     ''' is caught.
     ''' </summary>
     Public Function ExportToMDB(ByVal File As String, ByVal DatumOd As Date, ByVal DatumDo As Date) As Global.IxleZa.EDI.Export.Export.ExportResponse
+        Dim cn As OleDb.OleDbConnection = Nothing
+        Dim reader As SqlClient.SqlDataReader = Nothing
         Try
             Dim Cancel As Boolean = False
             RaiseEvent OnProgress(3, 1, "Export dokladů", 2, 1, "Inicializace dat")
@@ -25,7 +27,7 @@ Public Class Export
             ' Catalog.Create builds a new Jet 4.0 database (Engine Type=5) and fails if File
             ' already exists. That error reaches the Catch and comes back as a failed response.
             catalog.Create("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & FileName & ";Jet OLEDB:Engine Type=5")
-            Dim cn As OleDb.OleDbConnection
+            CallByName(catalog.ActiveConnection, "Close", CallType.Method)
             Dim SQL As String
             Dim AccessTable As DataTable
             Dim cmd As OleDb.OleDbCommand
@@ -51,7 +53,7 @@ Public Class Export
       " where DOKLADY.ID_TypDokladu=2 and DOKLADY.ID_DruhDokladu in (1,6,8) order by doklady.Cislo_Dokladu asc "
 
             Dim cmd1 As New SqlClient.SqlCommand(SQL, Core.NETCore.Database.Connection)
-            Dim reader As SqlClient.SqlDataReader = cmd1.ExecuteReader()
+            reader = cmd1.ExecuteReader()
 
             Dim sb As Text.StringBuilder = New System.Text.StringBuilder()
             RaiseEvent OnProgress(3, 2, "Export dokladů", 2, 1, "Generování exportního souboru")
@@ -91,6 +93,9 @@ Public Class Export
 
         Catch ex As Exception
             Return New Global.IxleZa.EDI.Export.Export.ExportResponse(False, ex.ToString)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            If cn IsNot Nothing Then cn.Dispose()
         End Try
 
     End Function
