@@ -40,8 +40,9 @@ Public Class Export
         'Lokalni promenne vyuzivane pro export dat do metadatabaze
         '-------------------------------------------------------
         Dim AdoCat As ADOX.Catalog
-        Dim connOle As System.Data.OleDb.OleDbConnection
+        Dim connOle As System.Data.OleDb.OleDbConnection = Nothing
         Dim sqlCmd As SqlClient.SqlCommand
+        Dim dr As SqlClient.SqlDataReader = Nothing
         Dim sqlCmdPol As SqlClient.SqlCommand
 
         Dim ppol As Integer
@@ -186,7 +187,7 @@ Public Class Export
                 sqlCmd.Parameters.AddWithValue("@DokladOd", Trim(DokladOd))
                 sqlCmd.Parameters.AddWithValue("@DokladDo", Trim(DokladDo))
             End If
-            Dim dr As SqlClient.SqlDataReader = sqlCmd.ExecuteReader()
+            dr = sqlCmd.ExecuteReader()
 
             While dr.Read
                 ' Appending "" turns DBNull into an empty string before Trim, so null text columns
@@ -310,6 +311,7 @@ Public Class Export
             ' exists, so each run needs a new path. The Jet 4.0 provider also requires the process
             ' to run as 32-bit.
             AdoCat.Create("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & MdbDabase & ";Jet OLEDB:Engine Type=5")
+            AdoCat.ActiveConnection.Close()
 
 
             '///////////////////////////
@@ -541,6 +543,9 @@ Public Class Export
             ' The message carries ex.ToString, which includes the exception type, message and
             ' stack trace.
             Return New ExportResponse(False, ex.ToString)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If connOle IsNot Nothing Then connOle.Close()
         End Try
 
     End Function
