@@ -164,7 +164,7 @@ Partial Public Class FrmExport
                 Case 15
                     SaveFileDialog.InitialDirectory = Settings.Export.Pohoda.Shared.DefaultExportFolder(Export.ExportType.VarioPrijateDokladyMDB)
                     SaveFileDialog.Filter = "soubory MDB (*.mdb)|*.mdb"
-                    SaveFileDialog.FileName = "VARIO_UHRADY" + Format(dtmOd.DateTime, "ddMMyyyy") + "_" + Format(dtmDo.DateTime, "ddMMyyyy") + ".mdb"
+                    SaveFileDialog.FileName = "VARIO_UHRADY_" + Format(dtmOd.DateTime, "ddMMyyyy") + "_" + Format(dtmDo.DateTime, "ddMMyyyy") + ".mdb"
                 Case 16
                     SaveFileDialog.InitialDirectory = Settings.Export.Pohoda.Shared.DefaultExportFolder(Export.ExportType.SymfoniaVydaneDokladyCSV)
                     SaveFileDialog.Filter = "soubory CSV (*.csv)|*.csv"
@@ -189,7 +189,7 @@ Partial Public Class FrmExport
             End If
 
         Catch ex As Exception
-
+            ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
