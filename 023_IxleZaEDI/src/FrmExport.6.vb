@@ -57,6 +57,9 @@ Partial Public Class FrmExport
                     result = MKSoftVFAInst.ExportVydaneDokladyToXML(Me.cboStrediska.SelectedItem.DataValue,
                                                                     Me.dtmOd.DateTime, Me.dtmDo.DateTime,
                                                                     txtFile.Text)
+                    If result.Successfully = False Then
+                        MsgboxTranslated("Chyba exportu " & vbNewLine & result.Description, MsgBoxStyle.Critical, Nothing, "")
+                    End If
 
                 ElseIf SelectedExportType = ExportType.MKSoftPrijateDodaciListyXML Then
 
@@ -67,6 +70,9 @@ Partial Public Class FrmExport
                     result = Export.MKSoft.Export.ExportPrijateDodaciListyToXML(Me.cboStrediska.SelectedItem.DataValue,
                                                                                 Me.dtmOd.DateTime, Me.dtmDo.DateTime,
                                                                                 Me.txtFile.Text)
+                    If result.Successfully = False Then
+                        MsgboxTranslated("Chyba exportu " & vbNewLine & result.Description, MsgBoxStyle.Critical, Nothing, "")
+                    End If
 
                 ElseIf SelectedExportType = ExportType.PohodaPrijateDokladyXML Then
 
@@ -76,6 +82,9 @@ Partial Public Class FrmExport
                                                        Settings.Export.Pohoda.Shared.Predkontace(ExportType.PohodaPrijateDokladyXML),
                                                        Settings.Export.Pohoda.Shared.UcetniJednotka(ExportType.PohodaPrijateDokladyXML), False,
                                                        chkZamknoutDoklady.Checked, dtmOd.DateTime, dtmDo.DateTime, "", "")
+                    If result.Successfully = False Then
+                        MsgboxTranslated("Chyba exportu " & vbNewLine & result.Description, MsgBoxStyle.Critical, Nothing, "")
+                    End If
 
                 ElseIf SelectedExportType = ExportType.PohodaVydaneDokladyXML Then
 
@@ -85,6 +94,9 @@ Partial Public Class FrmExport
                                                        Settings.Export.Pohoda.Shared.Predkontace(ExportType.PohodaVydaneDokladyXML),
                                                        Settings.Export.Pohoda.Shared.UcetniJednotka(ExportType.PohodaVydaneDokladyXML), False,
                                                        chkZamknoutDoklady.Checked, dtmOd.DateTime, dtmDo.DateTime, "", "")
+                    If result.Successfully = False Then
+                        MsgboxTranslated("Chyba exportu " & vbNewLine & result.Description, MsgBoxStyle.Critical, Nothing, "")
+                    End If
                 ElseIf SelectedExportType = ExportType.PohodaVydaneParagonyXML Then
 
                     ' This is a call on the type, as with the MKSoft delivery-note export, so this
@@ -94,6 +106,9 @@ Partial Public Class FrmExport
                                                        txtFile.Text,
                                                        Settings.Export.Pohoda.Shared.Predkontace(ExportType.PohodaVydaneParagonyXML),
                                                        Settings.Export.Pohoda.Shared.UcetniJednotka(ExportType.PohodaVydaneParagonyXML))
+                    If result.Successfully = False Then
+                        MsgboxTranslated("Chyba exportu " & vbNewLine & result.Description, MsgBoxStyle.Critical, Nothing, "")
+                    End If
 
                 ElseIf SelectedExportType = ExportType.AlfaSoftVydaneDokladyCSV Then
 
@@ -102,6 +117,9 @@ Partial Public Class FrmExport
                     result = Export.AlfaSoft.Export.ExportToCSV(Me.cboStrediska.SelectedItem.DataValue,
                                                            dtmOd.DateTime, dtmDo.DateTime,
                                                            txtFile.Text)
+                    If result.Successfully = False Then
+                        MsgboxTranslated("Chyba exportu " & vbNewLine & result.Description, MsgBoxStyle.Critical, Nothing, "")
+                    End If
 
                 ElseIf SelectedExportType = ExportType.MoneyVydaneFakturyXML Then
 
@@ -128,6 +146,9 @@ Partial Public Class FrmExport
                                                            txtFile.Text,
                                                            DruhDokladu, IsSK,
                                                            dtmOd.DateTime, dtmDo.DateTime, "", "")
+                    If result.Successfully = False Then
+                        MsgboxTranslated("Chyba exportu " & vbNewLine & result.Description, MsgBoxStyle.Critical, Nothing, "")
+                    End If
                 ElseIf SelectedExportType = ExportType.MoneyPrijateFakturyXML Then
 
                     ' This uses the same 0 to 3 mapping as the issued-invoice branch, but with the
@@ -152,8 +173,8 @@ Partial Public Class FrmExport
                                                        txtFile.Text,
                                                        DruhDokladu_npf, IsSK,
                                                        dtmOd.DateTime, dtmDo.DateTime, "", "")
-                    ' Only this branch and the later instance-based branches show the failure
-                    ' description. Earlier branches return their result without a message here.
+                    ' As in the other export branches, the failure description is shown when the
+                    ' result is unsuccessful.
                     If result.Successfully = False Then
                         MsgboxTranslated("Chyba exportu " & vbNewLine & result.Description, MsgBoxStyle.Critical, Nothing, "")
                     End If
@@ -214,6 +235,9 @@ Partial Public Class FrmExport
                                                          txtFile.Text, "",
                                                          Settings.Export.Pohoda.Shared.UcetniJednotka(ExportType.PohodaPrijateDokladyXML), False,
                                                          chkZamknoutDoklady.Checked, dtmOd.DateTime, dtmDo.DateTime, "", "")
+                    If result.Successfully = False Then
+                        MsgboxTranslated("Chyba exportu " & vbNewLine & result.Description, MsgBoxStyle.Critical, Nothing, "")
+                    End If
 
                 ElseIf SelectedExportType = ExportType.VarioUhradyVydaneDokladyMDB Then
 
