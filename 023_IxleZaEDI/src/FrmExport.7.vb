@@ -51,7 +51,7 @@ Partial Public Class FrmExport
                         Case Core.NETCore.Partneri.Export.EXPORT_ERROR_CODE.MAPPING_LOAD_ERROR
                             Me.IxlezaInfoPanel1.InitInfoPanel("", TSaver.TranslateObject("Exportu dat nebyl úspěšný!") & vbNewLine & TSaver.TranslateObject("Chyba při zpracování dat. Kontaktujte technickou podporu IXLEZA."), 4, False)
                         Case Else
-                            Me.IxlezaInfoPanel1.InitInfoPanel("", TSaver.TranslateObject("Exportu dat nebyl úspěšný!") & vbNewLine & ExportNew.ErrorText, 4, False)
+                            Me.IxlezaInfoPanel1.InitInfoPanel("", TSaver.TranslateObject("Exportu dat nebyl úspěšný!") & vbNewLine & ExportCenik.ErrorText, 4, False)
                     End Select
             End Select
         End If
@@ -118,7 +118,7 @@ Partial Public Class FrmExport
                 Call SetTlacitka()
             End If
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
 
     End Sub
@@ -209,9 +209,10 @@ Partial Public Class FrmExport
             ' either way.
             Call Me.UpdateLink()
             Call Me.SetTlacitka()
-            f.Dispose()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        Finally
+            If f IsNot Nothing Then f.Dispose()
         End Try
     End Sub
 
@@ -265,7 +266,7 @@ Partial Public Class FrmExport
                 End If
             End If
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
 
     End Sub
