@@ -230,7 +230,7 @@ Public Class FrmImport
                 Case EDI.Import.Common.ImportDoklady.IMPORT_TYPE.CSV
 
 
-                    Dim txtFP As New Microsoft.VisualBasic.FileIO.TextFieldParser(Me.txtFile.Text, enc)
+                    Using txtFP As New Microsoft.VisualBasic.FileIO.TextFieldParser(Me.txtFile.Text, enc)
 
                     Dim s As String = ""
                     Dim aField() As String = Nothing
@@ -281,6 +281,7 @@ Public Class FrmImport
                         RowIndex += 1
                     End While 'čtení řádků
                     importCls.RowCount = RowIndex - importCls.DataFromRow
+                    End Using
 
                 Case EDI.Import.Common.ImportDoklady.IMPORT_TYPE.XLS
 
