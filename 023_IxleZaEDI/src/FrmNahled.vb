@@ -92,6 +92,9 @@ Public Class FrmNahled
             If IsNothing(iExportConfigPartners) Then
                 Ixleza.Controls.UI.MsgboxTranslated("Hlavní konfigurace exportu nenalezena!", MsgBoxStyle.Exclamation, Nothing, "")
                 Me.Close()
+                btnStart.Enabled = False
+                btnChangeView.Enabled = False
+                Exit Sub
             End If
 
             ' A price list has no contacts output. The contacts page is disabled here, and its tab
@@ -177,6 +180,9 @@ Public Class FrmNahled
             If IsNothing(iExportConfigAcc) Then
                 Ixleza.Controls.UI.MsgboxTranslated("Hlavní konfigurace exportu nenalezena!", MsgBoxStyle.Exclamation, Nothing, "")
                 Me.Close()
+                btnStart.Enabled = False
+                btnChangeView.Enabled = False
+                Exit Sub
             End If
 
             ' The contacts tab is available only when the accounting configuration exports
@@ -371,7 +377,7 @@ Public Class FrmNahled
                         btnChangeView.Enabled = True
                         btnStop.Enabled = False
                     Else
-                        Me.Size = New Size(1000, 495)
+                        Me.Size = New Size(1000, 632)
                         btnStart.Enabled = False
                         btnChangeView.Enabled = False
                         btnStop.Enabled = True
@@ -529,6 +535,10 @@ Public Class FrmNahled
                                     End If
 
                                 Case Core.NETCore.Accounting.Config.Export.EXPORT_FORMAT.HTML
+                                    rtxtOutput.Visible = False
+                                    rtxtOutputContacts.Visible = False
+                                    Grd.Visible = True
+                                    GrdContacts.Visible = True
                                     Grd.Rows.Dispose()
                                     If Grd.DisplayLayout.Bands(0).Columns.Count = 0 Then
                                         InitGrd(Grd, interAcc.PreviewDT)
@@ -596,6 +606,8 @@ Public Class FrmNahled
                                     End If
 
                                 Case Core.NETCore.Partneri.Config.Export.EXPORT_FORMAT.HTML, Core.NETCore.Partneri.Config.Export.EXPORT_FORMAT.EDI
+                                    rtxtOutput.Visible = False
+                                    Grd.Visible = True
                                     Grd.Rows.Dispose()
                                     If Grd.DisplayLayout.Bands(0).Columns.Count = 0 Then
                                         InitGrd(Grd, interPartners.PreviewDT)
@@ -657,7 +669,7 @@ Public Class FrmNahled
     Public Shared Function GetInternetExplorerMajorVersion() As Integer
         Dim result As Integer = 0
         Try
-            Dim ieKey As RegistryKey = Registry.LocalMachine.OpenSubKey(InternetExplorerRootKey)
+            Using ieKey As RegistryKey = Registry.LocalMachine.OpenSubKey(InternetExplorerRootKey)
             If ieKey IsNot Nothing Then
                 ' svcVersion is read first because newer Internet Explorer installs keep their
                 ' real version there. For example, "11.0.9600.17843" gives 11.
@@ -672,6 +684,7 @@ Public Class FrmNahled
                     End If
                 End If
             End If
+            End Using
         Catch ex As Exception
         End Try
         Return result
@@ -683,7 +696,7 @@ Public Class FrmNahled
             ' If the key does not exist under HKCU it is not created here, and the result stays
             ' Default. IsBrowserEmulationSet then returns False, and the constructors try to set
             ' it on every start.
-            Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey(BrowserEmulationKey, True)
+            Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(BrowserEmulationKey, True)
             If key IsNot Nothing Then
                 ' FEATURE_BROWSER_EMULATION values are named after the executable file name, taken
                 ' from the first command-line argument. Renaming the executable means the stored
@@ -696,6 +709,7 @@ Public Class FrmNahled
                     result = CType(Convert.ToInt32(value), BrowserEmulationVersion)
                 End If
             End If
+            End Using
         Catch ex As Exception
         End Try
         Return result
@@ -712,7 +726,7 @@ Public Class FrmNahled
     Public Shared Function SetBrowserEmulationVersion(browserEmulationVersion__1 As BrowserEmulationVersion) As Boolean
         Dim result As Boolean = False
         Try
-            Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey(BrowserEmulationKey, True)
+            Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(BrowserEmulationKey, True)
             If key IsNot Nothing Then
                 Dim programName As String = Path.GetFileName(Environment.GetCommandLineArgs()(0))
                 ' Default (0) is never written. It removes the value instead, and passing False
@@ -727,6 +741,7 @@ Public Class FrmNahled
 
                 result = True
             End If
+            End Using
         Catch ex As Exception
         End Try
         Return result
