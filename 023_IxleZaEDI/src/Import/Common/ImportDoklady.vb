@@ -274,7 +274,7 @@ Public Class ImportDoklady
                         If _maCiziMenu Then
                             IgnorovaneImporty.Add(String.Format(TSaver.TranslateObject("Úhradu s variabilním symbolem {0} se nepodařilo naimportovat, protože měna úhrady neodpovídá měnám dokladu. Úhradu zaúčtujte ručně!")), VarNum)
                         ElseIf Not _jeUhrada And _rozdil2 <> 0 And CheckUhradaExist(Datum, _IDDoklad, _rozdil2, _IDMena) = False And CastkaHrazeno <> 0 Then
-                            Uhrady.Add(New FormatDefinition.Uhrada(Datum, _IDDoklad, _rozdil2, _IDMena, False))
+                            Uhrady.Add(New FormatDefinition.Uhrada(Datum, _IDDoklad, _rozdil2, _IDMena, _castka.IDMena <> _IDMena))
                             UspesneImporty.Add(VarNum)
                         Else
                             IgnorovaneImporty.Add(VarNum)
@@ -542,6 +542,7 @@ Public Class ImportDoklady
                 Case IMPORT_TYPE.CSV
                     Dim rdr As Microsoft.VisualBasic.FileIO.TextFieldParser
                     rdr = New Microsoft.VisualBasic.FileIO.TextFieldParser(File, fileEncoding) 'ENCODING
+                    Try
                     Dim s As String = ""
                     Dim radka As Integer = 1
                     Dim strData() As String
@@ -620,8 +621,10 @@ Public Class ImportDoklady
                         st.Stop()
                         currDur = st.ElapsedMilliseconds
                     End While
+                    Finally
                     rdr.Close()
                     rdr.Dispose()
+                    End Try
 
 
                 Case IMPORT_TYPE.XML
@@ -688,7 +691,7 @@ Public Class ImportDoklady
                     ' ends in OnError.
                     Dim schemaTable As DataTable = GetSchemaTable(objConnection.ConnectionString)
                     Dim sheetName As String = schemaTable.Rows(0)("TABLE_NAME")
-                    objCmd.CommandText = "SELECT * FROM [" & sheetName & "$]"
+                    objCmd.CommandText = "SELECT * FROM [" & sheetName & If(sheetName.TrimEnd("'"c).EndsWith("$"), "", "$") & "]"
                     objCmd.Connection = objConnection
 
                     Using da As New OleDb.OleDbDataAdapter
@@ -709,7 +712,7 @@ Public Class ImportDoklady
                         RaiseEvent OnProgress(3, 2, "Import úhrad", 2, 1, "Načtení úhrad ze souboru (řádek: " & _r & "/" & RowCount & ") Předpokládaný čas procesu: " & strDurLeft)
 
                         If _r >= DataFromRow Then
-                            Dim varnum As String = row(FieldDefinition("VARNUM").FieldColID)
+                            Dim varnum As String = row(FieldDefinition("VARNUM").FieldColID) & ""
                             Dim paiddbl As String = row(FieldDefinition("PAID").FieldColID).ToString.Trim & ""
                             If FieldDefinition("PAID").FieldType = FIELD_TYPES.F_NUM_DBL_DOT Then
                                 paiddbl = paiddbl.Replace(".", ",")
