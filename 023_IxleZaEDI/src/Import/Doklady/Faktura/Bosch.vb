@@ -88,7 +88,7 @@ Namespace Import.Doklady.Faktura
                         sel.ShowDialog()
                         If sel.DialogResult <> Windows.Forms.DialogResult.OK Then
                             ff.Readed = False
-                            Exit Function
+                            Return ff
 
                         End If
                         ' DokladID indexes both HEADER and FAKTURA, so each FAKTURA must hold one
@@ -277,7 +277,7 @@ Namespace Import.Doklady.Faktura
                         sel.ShowDialog()
                         If sel.DialogResult <> Windows.Forms.DialogResult.OK Then
                             ff.Readed = False
-                            Exit Function
+                            Return ff
 
                         End If
                         HeadRow = sel.DokladID
