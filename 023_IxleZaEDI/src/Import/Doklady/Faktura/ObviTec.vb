@@ -37,7 +37,7 @@ Namespace Import.Doklady.Faktura
         End Enum
 
         Public Shared Function ImportCsv() As FakturaData
-            Dim ofd As New OpenFileDialog
+            Using ofd As New OpenFileDialog
             ofd.Filter = "Auto Partner Faktura (*.csv) |*.csv|Všechny soubory (*.*) |*.*"
 
             If ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -46,6 +46,7 @@ Namespace Import.Doklady.Faktura
             Dim d As New FakturaData
             d.Readed = False
             Return d
+            End Using
 
         End Function
 
@@ -55,9 +56,9 @@ Namespace Import.Doklady.Faktura
         ''' </summary>
         Public Shared Function ImportCsv(ByVal File As String) As FakturaData
             Dim d As New FakturaData
+            Dim allData As TextFieldParser = Nothing
 
             Try
-                Dim allData As TextFieldParser
 
                 Dim delimitersArray As String() = {";"}
                 Dim currentLine As Integer
@@ -140,6 +141,8 @@ Namespace Import.Doklady.Faktura
 
             Catch ex As Exception
                 d.Readed = False
+            Finally
+                If allData IsNot Nothing Then allData.Close()
             End Try
             Return d
         End Function
