@@ -146,11 +146,11 @@ Public Class ImportDokladyGeParts
                 ' fetched.
                 xmlDoc.XmlResolver = Nothing
                 xmlDoc.InnerXml = strXml
-                ' A missing attribute is ignored, and the field keeps the value from an earlier
-                ' load. The same happens when the configuration string is empty.
-                Try : fiks = xmlDoc.SelectSingleNode("Configuration").Attributes("fiks").Value : Catch : End Try
-                Try : nr_kontrahenta_motonet = xmlDoc.SelectSingleNode("Configuration").Attributes("nr_kontrahenta_motonet").Value : Catch : End Try
-                Try : webServiceAdress = xmlDoc.SelectSingleNode("Configuration").Attributes("webServiceAdress").Value : Catch : End Try
+                ' A missing attribute throws, and the load ends with the message below. When the
+                ' configuration string is empty, the fields keep the values from an earlier load.
+                fiks = xmlDoc.SelectSingleNode("Configuration").Attributes("fiks").Value
+                nr_kontrahenta_motonet = xmlDoc.SelectSingleNode("Configuration").Attributes("nr_kontrahenta_motonet").Value
+                webServiceAdress = xmlDoc.SelectSingleNode("Configuration").Attributes("webServiceAdress").Value
             End If
             FillInvoicesFromWebService()
         Catch ex As Exception
@@ -204,7 +204,7 @@ Public Class ImportDokladyGeParts
             Try
                 faktury = GePartsWS.ZwrocNumeryFaktur(fiks, nr_kontrahenta_motonet, den)
             Catch ex As Exception
-
+                faktury = New String() {}
             End Try
 
             If faktury.Length = 0 Then Continue For
@@ -451,6 +451,8 @@ Public Class ImportDokladyGeParts
 
         End Select
 
+        Call SetTlacitka()
+
     End Sub
 
     Private Sub btn_ImportStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ImportStart.Click
@@ -613,7 +615,7 @@ Public Class ImportDokladyGeParts
                                                                                Item.Nazev, _
                                                                                Item.Prefix, _
                                                                                CenaZaMJ / MinicrossItem.UnitPerPackage, _
-                                                                               CenaCelkem / MinicrossItem.UnitPerPackage, _
+                                                                               CenaCelkem, _
                                                                                0, _
                                                                                0, _
                                                                                0, _
