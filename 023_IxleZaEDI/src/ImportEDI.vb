@@ -278,7 +278,7 @@ Public Class ImportEDI
             End Select
 
             Dim TypDokladu As Core.NETCore.Doklady.Vydane.Enums.Druhy = NETCore.Doklady.Vydane.Enums.Druhy.FakturaVystavena
-            If faktura.Value < 0 Then
+            If faktura.Value <= 0 Then
                 TypDokladu = NETCore.Doklady.Vydane.Enums.Druhy.OpravnyDoklad
             Else
                 TypDokladu = NETCore.Doklady.Vydane.Enums.Druhy.FakturaVystavena
@@ -626,7 +626,7 @@ Public Class ImportEDI
                                             ' The total is rebuilt from the surcharged unit price
                                             ' and replaces the supplier total. Unit 100 with 5 %
                                             ' and quantity 2 gives 105 and 210.
-                                            CenaCelkem = (Cena * Mnozstvi)
+                                            CenaCelkem = (Cena * Math.Abs(Mnozstvi))
                                         End If
 
                                         ' The item type decides how the line is written. A text
