@@ -603,6 +603,7 @@ Public Class ImportPrijDodListyACI
                     ' The value is split on ';'. For example, "12;34" gives "12" and "34".
                     Me.DeliveryAdress = CurWsConfig.SelectSingleNode("Configuration").Attributes("DeliveryAdress").Value.Split(";"c)
                 Catch
+                    Me.DeliveryAdress = New String() {}
                 End Try
             End If
 
