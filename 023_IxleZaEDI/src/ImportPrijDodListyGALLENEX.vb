@@ -168,7 +168,7 @@ Public Class ImportPrijDodListyGALLENEX
                         ' PriceTax, Currency, DnNumber, TecDoc, Brand, PriceItem. Price is the
                         ' supplier's line total, and PriceItem is the unit price taken from it.
                         ' For example, cena 250 with pocetKs 5 gives PriceItem 50.
-                        item.Items.Add(New WebRespDeliveryNoteItem(-1, itemIn.APMid, itemIn.nazev, itemIn.pocetKs, -1, cSysnum(itemIn.cena), -1, -1, "", itemIn.TecomId, Catalogs.Tecdoc.UI.GetBrandName(itemIn.TecomDod), cSysnum(itemIn.cena) / cSysnum(itemIn.pocetKs)))
+                        item.Items.Add(New WebRespDeliveryNoteItem(-1, itemIn.APMid, itemIn.nazev, itemIn.pocetKs, -1, cSysnum(itemIn.cena), -1, -1, "", itemIn.TecomId, Catalogs.Tecdoc.UI.GetBrandName(itemIn.TecomDod), If(cSysnum(itemIn.pocetKs) = 0, 0.0, cSysnum(itemIn.cena) / cSysnum(itemIn.pocetKs))))
                     Next
                     ' This is the sum of the line totals, not of the unit prices. It is stored in
                     ' a String property and converted back with cSysnum when the row is built.
@@ -499,20 +499,19 @@ Public Class ImportPrijDodListyGALLENEX
                 ' Without a resolver, the document does not load external DTDs or entities.
                 doc.XmlResolver = Nothing
                 doc.InnerXml = config
-                ' If the GallenexLogin attribute is missing, the throw is swallowed and Login keeps its
-                ' previous value, which is Nothing on the first fetch. The same applies to
-                ' GallenexPassword below. An empty configuration still runs the fetch with those
-                ' values.
+                ' If the GallenexLogin or GallenexPassword attribute is missing, the error is passed
+                ' on to the Catch below and no fetch runs. An empty configuration still runs the
+                ' fetch with the previous values, which are Nothing on the first fetch.
                 Try
                     Login = doc.SelectSingleNode("Configuration").Attributes("GallenexLogin").Value
                 Catch
-
+                    Throw
                 End Try
 
                 Try
                     Password = doc.SelectSingleNode("Configuration").Attributes("GallenexPassword").Value
                 Catch
-
+                    Throw
                 End Try
 
             End If
