@@ -298,7 +298,7 @@ Public Class ImportPrijDodListyMP
                                                     "", _
                                                     "", _
                                                     dUnitPriceWithoutDPH / mxItem.UnitPerPackage, _
-                                                    dPriceWithoutDPH / mxItem.UnitPerPackage, 0, _
+                                                    dPriceWithoutDPH, 0, _
                                                     0, _
                                                     0, _
                                                     "", _
