@@ -290,7 +290,7 @@ Public Class ImportPrijDodListyPolcar
                     For Each invoiceItemsSetting In invoiceSetting.ShippingNoteItems
                         ' A configured brand is stored on every item and is later handed to the
                         ' MiniCROSS lookup.
-                        If PolcarBrand.Length > 0 Then
+                        If Not String.IsNullOrEmpty(PolcarBrand) Then
                             ' Line total = unit price × collected quantity, e.g. 12.50 × 4 =
                             ' 50.00. The ordered quantity is kept only for display.
                             webRespDeliveryNote.Items.Add(New WebRespDeliveryNoteItem(-1, invoiceItemsSetting.PartNumber, "", invoiceItemsSetting.QuantityCollected, -1, _
