@@ -190,6 +190,7 @@ Public Class Configuration
                 End Try
 
             End If
+            Return True
         Catch ex As System.Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod())
         End Try
