@@ -88,6 +88,7 @@ Partial Public Class PCL
                     Dim WS As IxleZa.EDI.Web2WS.Web2WSClient = Nothing
                     Dim Login = Core.NETCore.Partneri.Dodavatel.Dodavatel.EDIGetLoginData(IDSupplier, IDBranch)
                     WS = New IxleZa.EDI.Web2WS.Web2WSClient()
+                    Try
                     If Login.URL.ToString.ToLower.StartsWith("https") Then
                         Dim basicBinding As ServiceModel.BasicHttpBinding = WS.Endpoint.Binding
                         basicBinding.Security.Mode = ServiceModel.BasicHttpSecurityMode.Transport
@@ -101,6 +102,9 @@ Partial Public Class PCL
 
                     Dim Result As wsExchangeOrderRequestResponse = WS.InsertOrder2(Login.Login, Login.Pass, Description, Type, oReq, SearchSimilar, RemoveSpaces)
                     Return Result
+                    Finally
+                        CloseClient(WS)
+                    End Try
 
                 Case 2
                 Case 3
@@ -124,6 +128,7 @@ Partial Public Class PCL
             Dim WS As IxleZa.EDI.Web2WS.Web2WSClient = Nothing
             Dim Login = Core.NETCore.Partneri.Dodavatel.Dodavatel.EDIGetLoginData(IDSupplier, IDBranch)
             WS = New IxleZa.EDI.Web2WS.Web2WSClient()
+            Try
             If Login.URL.ToString.ToLower.StartsWith("https") Then
                 Dim basicBinding As ServiceModel.BasicHttpBinding = WS.Endpoint.Binding
                 basicBinding.Security.Mode = ServiceModel.BasicHttpSecurityMode.Transport
@@ -137,10 +142,22 @@ Partial Public Class PCL
 
             Dim Result As wsExchangeOrderRequestResponse3 = WS.InsertOrder4(Login.Login, Login.Pass, Description, Type, oReq, SearchSimilar, RemoveSpaces, ExtIDTransport)
             Return Result
+            Finally
+                CloseClient(WS)
+            End Try
 
         Catch ex As Exception
             Return New wsExchangeOrderRequestResponse3(Nothing, New wsResponse(InterfaceDefinition.ClassesWS.wsReponseStatus.FAILED, ex.Message.ToString))
         End Try
     End Function
+
+    Private Shared Sub CloseClient(WS As System.ServiceModel.ICommunicationObject)
+        If WS Is Nothing Then Return
+        Try
+            If WS.State = System.ServiceModel.CommunicationState.Faulted Then WS.Abort() Else WS.Close()
+        Catch
+            WS.Abort()
+        End Try
+    End Sub
 
 End Class
