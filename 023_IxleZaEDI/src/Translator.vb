@@ -52,7 +52,7 @@ Public Class Translator
             ' builds its own eight-element array.
             Select Case IDString
                 Case 1
-                    Dim textOptions() As String = {"Vyberte fakturu pro import", "Wybierz fakturę do eksportu", "", "", "", "", "", ""}
+                    Dim textOptions() As String = {"Vyberte fakturu pro import", "Wybierz fakturę do importu", "", "", "", "", "", ""}
                     ' ActiveLanguage is used directly as the array index, so it must be
                     ' between 0 and 7. Any other value throws IndexOutOfRangeException from
                     ' whichever case matches, including the all-empty ones. Case Else is the
@@ -81,7 +81,7 @@ Public Class Translator
                 Case 7
                     ' The Czech and Polish texts of a case are independent strings. Editing
                     ' one slot does not change the other.
-                    Dim textOptions() As String = {"Typ export:u", "Typ eksportu:", "", "", "", "", "", ""}
+                    Dim textOptions() As String = {"Typ exportu:", "Typ eksportu:", "", "", "", "", "", ""}
                     Return textOptions(ActiveLanguage)
 
                 Case 8
@@ -120,8 +120,8 @@ Public Class Translator
                     Return textOptions(ActiveLanguage)
 
                 Case 11
-                    ' Ids 11 and 21 carry the same Czech text, so the Czech screens cannot
-                    ' tell them apart by label alone.
+                    ' Id 11 names the output file, while id 21 names the import source
+                    ' file.
                     Dim textOptions() As String = {"Výstupní soubor:" _
                         , "Folder docelowy:" _
                         , "" _
@@ -225,7 +225,7 @@ Public Class Translator
 
                 Case 20
                     Dim textOptions() As String = {"Typ importu:" _
-                        , "Tym importu:" _
+                        , "Typ importu:" _
                         , "" _
                         , "" _
                         , "" _
@@ -235,7 +235,7 @@ Public Class Translator
                     Return textOptions(ActiveLanguage)
 
                 Case 21
-                    Dim textOptions() As String = {"Výstupní soubor:" _
+                    Dim textOptions() As String = {"Zdrojový soubor:" _
                         , "Plik źródłowy:" _
                         , "" _
                         , "" _
