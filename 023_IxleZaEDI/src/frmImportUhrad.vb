@@ -182,7 +182,7 @@ Public Class frmImportUhrad
 
                 '1.) načíst hodnoty z tabulky, pokud je var. sym.Datum Cena ruzne od nulova Nazev zboziNE prazdny
                 ' vytvoreni zaznamu
-                If VS.ToString.Length <> 0 And DatumCheck = True And UhradaCelkem.ToString.Length <> 0 And Uhrada.ToString.Length <> 0 Then
+                If VS.ToString.Length <> 0 And DatumCheck = True And UhradaCelkem <> 0 And Uhrada <> 0 Then
                     ImportVS = ImportDoklady.GetFakturaIDFromVSWithCheck(VS, Core.NETCore.Doklady.Vydane.Enums.Typy._VF_FA, -1)
 
                     If ImportVS.Result = ImportDoklady.ResultsFromGetFakturaIDFromVS.Uspesne Then
@@ -253,9 +253,9 @@ Public Class frmImportUhrad
         End Try
     End Sub
     ''' <summary>
-    ''' Cuts a trailing currency code from an amount. The limit is one before the first letter, so
-    ''' the character in front of the letter is dropped as well. Example: "100 Kč" has 'K' at index
-    ''' 4, so a = 3 and the result is "100".
+    ''' Cuts a trailing currency code from an amount. The limit is the first letter, and the part
+    ''' before it is trimmed. Example: "100 Kč" has 'K' at index
+    ''' 4, so a = 4 and the result is "100".
     ''' </summary>
     Public Shared Function RemoveCurrency(ByVal s As String) As String
         Dim i As Integer
@@ -264,13 +264,13 @@ Public Class frmImportUhrad
         ' finding the first currency sign "
         For i = 0 To s.Length - 1
             If Char.IsLetter(s.Chars(i)) Then
-                a = i - 1
+                a = i
                 Exit For
             End If
         Next
         ' Conditional that deletes the second "
         If a <> 0 Then
-            Return s.Substring(0, a)
+            Return s.Substring(0, a).Trim()
         Else
             Return s
         End If
