@@ -89,7 +89,7 @@ Partial Public Class frmOdeslatObjednavky
             ' SupportOrderType is True.
             If Not SupportOrderType Then cboTypObjednavky.Enabled = False Else cboTypObjednavky.Enabled = True
         End If
-        cboTypObjednavky.SelectedIndex = 0
+        If cboTypObjednavky.Items.Count > 0 Then cboTypObjednavky.SelectedIndex = 0
         ' bLoaded turns True only after the order type has its initial selection and before
         ' the supplier stocks are reloaded.
         bLoaded = True
