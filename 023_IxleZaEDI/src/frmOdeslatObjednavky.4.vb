@@ -70,6 +70,10 @@ Partial Public Class frmOdeslatObjednavky
             ' Any failure, including no selected centre, gives status -1 with only Neznámá, and
             ' the order type box is disabled.
             SupportedOrderTypes = New wsResponseOrderTypes(tmp, New wsResponse(-1, ""))
+            SupportOrderType = False
+            ' A client that never got its channel (no service address) has nothing to abort.
+            If ExClass IsNot Nothing AndAlso ExClass.State <> CommunicationState.Created Then ExClass.Abort()
+            ExClass = Nothing
             cboTypObjednavky.Enabled = False
         End Try
 
