@@ -153,7 +153,7 @@ Partial Public Class frmOdeslatObjednavky
 
                     ' The controller receives the configuration string itself. The Login and
                     ' Password parsed above are not passed to it.
-                    onlineWSController = New Core.NETCore.Partneri.Dodavatel.OnLine.OnlineWSController(Core.NETCore.Partneri.Dodavatel.OnLine.Suppliers.ACI, Core.NETCore.Partneri.Dodavatel.OnlineWSConfiguration(iIDSupplier, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko))
+                    onlineWSController = New Core.NETCore.Partneri.Dodavatel.OnLine.OnlineWSController(Core.NETCore.Partneri.Dodavatel.OnLine.Suppliers.ACI, Core.NETCore.Partneri.Dodavatel.OnlineWSConfiguration(iIDSupplier, CboStredisko.SelectedItem.DataValue))
                     Dim wOnlineWSResponse As Core.NETCore.Partneri.Dodavatel.OnLine.wsStateResponse = onlineWSController.GetItems(wRequestList)
                     Dim wIsOKWS As Boolean = True
                     ' When the response state is not OK, the items keep the state and quantities
