@@ -29,6 +29,12 @@ Partial Public Class frmOdeslatObjednavky
     End Sub
     Private Sub AsyncTester_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles AsyncTester.RunWorkerCompleted
         If Not e.Cancelled Then 'verification done
+            If e.Error IsNot Nothing Then
+                txtResult.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " Chyba služby: " & e.Error.Message)
+                EnableControls(True, True)
+                Finished = True
+                Exit Sub
+            End If
             Dim inError As Boolean = False
             ' Result is read only inside the not-cancelled branch, because reading
             ' RunWorkerCompletedEventArgs.Result after a cancellation throws.
@@ -240,15 +246,28 @@ Partial Public Class frmOdeslatObjednavky
 
                 ' InsertOrder2 also passes the selected order type. InsertOrder is used when the
                 ' connector does not support order types.
-                If SupportOrderType Then
+                Dim bSupportOrderType As Boolean = SupportOrderType
+                Dim sPoznamka As String = Nothing
+                Dim oTyp As InterfaceDefinition.Enums.DruhObjednavky
+                Dim bBezVyrobce As Boolean
+                Dim bRemoveSpace As Boolean
+                Me.Invoke(New MethodInvoker(Sub()
+                                                sPoznamka = Me.txtPoznamka.Text
+                                                bBezVyrobce = chkZkustiBezVyrobce.Checked
+                                                bRemoveSpace = chkRemoveSpace.Checked
+                                                If bSupportOrderType Then
+                                                    oTyp = CType(cboTypObjednavky.SelectedItem.DataValue, InterfaceDefinition.Enums.DruhObjednavky)
+                                                End If
+                                            End Sub))
+                If bSupportOrderType Then
                     Dim res As InterfaceDefinition.ClassesWS.wsExchangeOrderRequestResponse
-                    res = ExClass.InsertOrder2(EDILogin.Login, EDILogin.Pass, Me.txtPoznamka.Text, CType(cboTypObjednavky.SelectedItem.DataValue, InterfaceDefinition.Enums.DruhObjednavky), wsOrderRequest, chkZkustiBezVyrobce.Checked, chkRemoveSpace.Checked)
+                    res = ExClass.InsertOrder2(EDILogin.Login, EDILogin.Pass, sPoznamka, oTyp, wsOrderRequest, bBezVyrobce, bRemoveSpace)
                     e.Result = res
 
                 Else
 
                     Dim res As InterfaceDefinition.ClassesWS.wsExchangeOrderRequestResponse
-                    res = ExClass.InsertOrder(EDILogin.Login, EDILogin.Pass, Me.txtPoznamka.Text, wsOrderRequest, chkZkustiBezVyrobce.Checked, chkRemoveSpace.Checked)
+                    res = ExClass.InsertOrder(EDILogin.Login, EDILogin.Pass, sPoznamka, wsOrderRequest, bBezVyrobce, bRemoveSpace)
                     e.Result = res
                 End If
 
