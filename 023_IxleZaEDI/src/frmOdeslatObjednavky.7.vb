@@ -241,7 +241,7 @@ Partial Public Class frmOdeslatObjednavky
                             '//Resolvujeme bez prefixu a bez výrobce
                             '<- ObjBrand:=False, ObjPref:=False
                             SIID = Trim(.SubItems("objcislo").Value & "")
-                            SIVyrobce = Trim(.SubItems("objvyrobce").Value & "")
+                            SIVyrobce = ""
 
                         ElseIf (ObjBrand = True And ObjPref = True) Then
                             '//Resolvujeme s prefixem a vyrobcem
@@ -292,9 +292,9 @@ Partial Public Class frmOdeslatObjednavky
 
         Catch ex As Exception
 
-            ' An exception ends the loop, but the lines collected before it are still returned and
-            ' sent.
-            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            ' An exception ends the loop and is passed on, so the send ends with it and no
+            ' incomplete order is sent.
+            Throw
 
         End Try
 
