@@ -198,13 +198,13 @@ Partial Public Class frmOdeslatObjednavky
         Dim soapBodyNode As XmlElement = document.CreateElement("soap", "Body", "http://schemas.xmlsoap.org/soap/envelope/")
         document.DocumentElement.AppendChild(soapBodyNode)
 
-        Dim createRequestNode As XmlElement = document.CreateElement("CreateRequest")
+        Dim createRequestNode As XmlElement = document.CreateElement("CreateRequest", "http://www.cybersoft.cz/I6/Web/WebService/Order/")
         createRequestNode.SetAttribute("xmlns", "http://www.cybersoft.cz/I6/Web/WebService/Order/")
         ' The service element carries a default namespace, so the Order, ComShipTo and OrdItem
         ' children written under it are read in that namespace.
         soapBodyNode.AppendChild(createRequestNode)
 
-        Dim orderNode As XmlElement = document.CreateElement("Order")
+        Dim orderNode As XmlElement = document.CreateElement("Order", createRequestNode.NamespaceURI)
         ' Each request gets a new 7-character code. The supplier refuses a code it already holds
         ' ("OrdCodeO already exists!"), so a resend never reuses the previous one.
         orderNode.SetAttribute("CodeO", GenerateID())
@@ -218,16 +218,16 @@ Partial Public Class frmOdeslatObjednavky
         ' ComShipTo is added only when a delivery address ID is given. An empty string sends the
         ' order without it.
         If DeliveryAdress <> "" Then
-            Dim shipToNode As XmlElement = document.CreateElement("ComShipTo")
+            Dim shipToNode As XmlElement = document.CreateElement("ComShipTo", createRequestNode.NamespaceURI)
             shipToNode.SetAttribute("Id", DeliveryAdress)
             orderNode.AppendChild(shipToNode)
         End If
 
-        Dim itemsNode As XmlElement = document.CreateElement("OrdItemList")
+        Dim itemsNode As XmlElement = document.CreateElement("OrdItemList", createRequestNode.NamespaceURI)
         orderNode.AppendChild(itemsNode)
 
         For Each item As WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem In orderRequest.Items
-            Dim itemNode As XmlElement = document.CreateElement("OrdItem")
+            Dim itemNode As XmlElement = document.CreateElement("OrdItem", createRequestNode.NamespaceURI)
             itemNode.SetAttribute("StiCode", item.SupplierProductCode)
             itemNode.SetAttribute("Qty", item.Qty.ToString)
             itemsNode.AppendChild(itemNode)
@@ -236,16 +236,20 @@ Partial Public Class frmOdeslatObjednavky
         Return document
     End Function
 
+    Private Shared ReadOnly idRandomizer As New Random
+
     Public Shared Function GenerateID() As String
 
         Dim alphaNumeric As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ0123456789"
-        Dim randomizer As New Random
+        Dim randomizer As Random = idRandomizer
         Dim stringBuilder As New Text.StringBuilder
 
-        For x As Integer = 1 To 7
-            Dim cislo As Integer = randomizer.Next(0, 35)
-            stringBuilder.Append(alphaNumeric.Substring(cislo, 1))
-        Next x
+        SyncLock randomizer
+            For x As Integer = 1 To 7
+                Dim cislo As Integer = randomizer.Next(0, alphaNumeric.Length)
+                stringBuilder.Append(alphaNumeric.Substring(cislo, 1))
+            Next x
+        End SyncLock
 
         Return stringBuilder.ToString
 
@@ -276,6 +280,10 @@ Partial Public Class frmOdeslatObjednavky
             httpresponse = CType(request.GetResponse(), HttpWebResponse)
         Catch ex As WebException
             Dim errorResponse As HttpWebResponse = CType(ex.Response, HttpWebResponse)
+            If errorResponse Is Nothing Then
+                res = New WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse(-1, "", WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse.OrderRequestResponseStatus.RequestProcessingError, orderRequest, "Nespecifikovaná chyba!")
+                Return New ClassesWS.wsExchangeOrderRequestResponse(res, New ClassesWS.wsResponse(ClassesWS.wsReponseStatus.OK, ""))
+            End If
             Dim reader As StreamReader
             Dim sResponseXml As String
             statusDescription = ""
@@ -284,6 +292,7 @@ Partial Public Class frmOdeslatObjednavky
                 Dim responseStream As Stream = errorResponse.GetResponseStream()
                 reader = New StreamReader(responseStream)
                 sResponseXml = reader.ReadToEnd()
+                reader.Close()
                 xmlResponse.LoadXml(sResponseXml)
             End If
             Select Case errorResponse.StatusCode
@@ -303,6 +312,7 @@ Partial Public Class frmOdeslatObjednavky
                 Case Else
                     statusDescription = "Nespecifikovaná chyba!"
             End Select
+            errorResponse.Close()
             ' Errors are reported through RequestProcessingError on the inner response together
             ' with the description. The outer wsResponse is still OK, so callers have to check the
             ' inner status.
@@ -314,6 +324,8 @@ Partial Public Class frmOdeslatObjednavky
         Dim stream As Stream = httpresponse.GetResponseStream()
         Dim reader2 As StreamReader = New StreamReader(stream)
         Dim sResponseXml1 As String = reader2.ReadToEnd()
+        reader2.Close()
+        httpresponse.Close()
         xmlResponse.LoadXml(sResponseXml1)
 
         Dim ok As Boolean = True
