@@ -68,7 +68,7 @@ Public Class frmXslt
         If intStartIndex <> -1 Then
             ' existuje document.colortable
             Dim intEndIndex As Integer = strTextAsRtf.IndexOf("}"c, intStartIndex)
-            strTextAsRtf = strTextAsRtf.Remove(intStartIndex, intEndIndex - intStartIndex)
+            strTextAsRtf = strTextAsRtf.Remove(intStartIndex, intEndIndex - intStartIndex + 1)
             ' Colour indices follow this order, 1 red, 2 green, 3 blue, so the \cfN codes below
             ' depend on it.
             strTextAsRtf = strTextAsRtf.Insert(intStartIndex, "colortbl ;\red255\green0\blue0;\red0\green128\blue0;\red0\green0\blue255;}")
@@ -84,7 +84,8 @@ Public Class frmXslt
 
         ' Each "<" or ">" gets colour switches around it: \cf3 (blue) on the bracket, \cf1 on the
         ' tag name, \cf2 (green) on comments, \cf0 after ">".
-        For intLoop As Integer = 0 To strTextAsRtf.Length - 1
+        Dim intLoop As Integer = 0
+        Do While intLoop < strTextAsRtf.Length
 
             ' Je-li znak < , obarvi text <!-comment než se ojeví >
             ' Je-li znak < !- , text <-comment-> se obarví celý
@@ -116,7 +117,8 @@ Public Class frmXslt
                 End If
             End If
 
-        Next
+            intLoop = intLoop + 1
+        Loop
 
         txtXslt.Rtf = strTextAsRtf
     End Sub
