@@ -214,7 +214,7 @@ Public Class setMKSOFT_PDL
       ' captions.
       e.Layout.Bands(0).Columns("ID").Hidden = True
       e.Layout.Bands(0).Columns("Nazev").Header.VisiblePosition = 1
-      e.Layout.Bands(0).Columns("Predkontace").Header.VisiblePosition = 2
+      If e.Layout.Bands(0).Columns.Exists("Predkontace") Then e.Layout.Bands(0).Columns("Predkontace").Header.VisiblePosition = 2
 
       e.Layout.Bands(0).Columns("Nazev").Header.Caption = "Dodavatel"
       e.Layout.Bands(0).Columns("ZakladDane_MD").Header.Caption = "Základ daně" & vbNewLine & "Účet Má dáti"
