@@ -38,6 +38,7 @@ Public Class setMKSoftVydane
         ' A new Configuration is created before loading. Properties missing from the stored XML,
         ' or all of them when no row exists, then show as "" instead of the previous branch's
         ' values.
+        If CboStredisko.SelectedItem Is Nothing Then Exit Sub
         IDStrediska = Val(CboStredisko.SelectedItem.DataValue)
         config.iActiveConfig = New Configuration
         config.ActiveConfig.LoadFromXML(config.XML_Configuration(IDStrediska))
