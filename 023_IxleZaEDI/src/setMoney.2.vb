@@ -60,10 +60,10 @@ Partial Public Class setMoney
             txtKonstSymDP.Value = IxleZa.EDI.Settings.Export.Money.Shared.KonstatniSymbolDP(iExportType)
             txtCleneniTuzemskoDP.Value = IxleZa.EDI.Settings.Export.Money.Shared.CleneniDphTuzemskoDP(iExportType)
             txtCleneniZahraniciDP.Value = IxleZa.EDI.Settings.Export.Money.Shared.CleneniDphZahraniciDP(iExportType)
-            ' The DP rounding combos read the same StylZaokrouhleni and TypZaokrouhleni values as
-            ' the plain combos above, so both pages show identical rounding.
-            Me.FillComboStylZaokrouhleni(IxleZa.EDI.Settings.Export.Money.Shared.StylZaokrouhleni(iExportType), CboZoakrouh_CelkemDP)
-            Me.FillComboTypZaokrouhleni(IxleZa.EDI.Settings.Export.Money.Shared.TypZaokrouhleni(iExportType), CboZoakrouh_Celkem_TypDP)
+            ' The DP rounding combos read their own StylZaokrouhleniDP and TypZaokrouhleniDP values,
+            ' so each page shows its own rounding.
+            Me.FillComboStylZaokrouhleni(IxleZa.EDI.Settings.Export.Money.Shared.StylZaokrouhleniDP(iExportType), CboZoakrouh_CelkemDP)
+            Me.FillComboTypZaokrouhleni(IxleZa.EDI.Settings.Export.Money.Shared.TypZaokrouhleniDP(iExportType), CboZoakrouh_Celkem_TypDP)
         Catch ex As Exception
 
         End Try
