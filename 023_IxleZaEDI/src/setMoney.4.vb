@@ -49,9 +49,9 @@ Partial Public Class setMoney
                 Select Case iExportType
                     Case ExportType.MoneyPrijateFakturyXML
                     Case ExportType.MoneyVydaneFakturyXML
-                        ' From received invoices, issued invoices go to tab 1, not tab 0. Tabs 3
+                        ' From received invoices, issued invoices go to tab 0, as tabs 3
                         ' to 5 send the same type to tab 0.
-                        tabDoklady.SelectedIndex = 1
+                        tabDoklady.SelectedIndex = 0
                     Case ExportType.MoneyVydaneParagonyXML
                         tabDoklady.SelectedIndex = 6
                     Case ExportType.PohodaPrijateDokladySkXML, ExportType.PohodaVydaneDokladySkXML, _
@@ -160,6 +160,7 @@ Partial Public Class setMoney
 
             End Select
         End If
+        frmXslt.Dispose()
 
     End Sub
 
