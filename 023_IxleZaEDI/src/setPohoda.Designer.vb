@@ -507,7 +507,7 @@ Partial Class setPohoda
         '
         Me.txtText.AutoTranslate = True
         Me.txtText.Location = New System.Drawing.Point(111, 219)
-        Me.txtText.MaxLength = 10
+        Me.txtText.MaxLength = 65535
         Me.txtText.Name = "txtText"
         Me.txtText.Size = New System.Drawing.Size(351, 21)
         Me.txtText.TabIndex = 488
