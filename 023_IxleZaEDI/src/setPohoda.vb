@@ -178,7 +178,7 @@ Public Class setPohoda
     End Sub
 
     Private Sub btnSelectFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectFolder.Click
-        Dim dlg As New System.Windows.Forms.FolderBrowserDialog()
+        Using dlg As New System.Windows.Forms.FolderBrowserDialog()
         ' An empty or missing path starts the browser in the application folder.
         If IO.Directory.Exists(txtDefaultFolder.Text) Then
             dlg.SelectedPath = txtDefaultFolder.Text
@@ -188,6 +188,7 @@ Public Class setPohoda
         If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             txtDefaultFolder.Text = dlg.SelectedPath
         End If
+        End Using
     End Sub
 
     ''' <summary>
