@@ -110,7 +110,7 @@ Public Class setSymfonia
         Me.Close()
     End Sub
     Private Sub btnSelectFolder_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSelectFolder.Click
-        Dim FolderDialog As New FolderBrowserDialog()
+        Using FolderDialog As New FolderBrowserDialog()
         ' A missing or nonexistent path starts the browser in the application folder instead.
         If IO.Directory.Exists(txtDefaultFolder.Text) Then
             FolderDialog.SelectedPath = txtDefaultFolder.Text
@@ -121,5 +121,6 @@ Public Class setSymfonia
         If FolderDialog.ShowDialog() = DialogResult.OK Then
             txtDefaultFolder.Text = FolderDialog.SelectedPath
         End If
+        End Using
     End Sub
 End Class
