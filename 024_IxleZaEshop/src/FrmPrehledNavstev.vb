@@ -290,7 +290,7 @@ Public Class FrmPrehledNavstev
          End If
 
       Catch ex As Exception
-
+         ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
       End Try
 
    End Sub
@@ -298,7 +298,7 @@ Public Class FrmPrehledNavstev
 
    ''' <summary>
    ''' The keys must match the tool keys set in the designer. Exceptions from any action are
-   ''' discarded without a message.
+   ''' reported through the error handler.
    ''' </summary>
    Private Sub UltraToolbarsManager1_ToolClick(sender As Object, e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
 
@@ -322,7 +322,7 @@ Public Class FrmPrehledNavstev
          End Select
 
       Catch ex As Exception
-
+         ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
       End Try
 
 
@@ -424,6 +424,8 @@ Public Class FrmPrehledNavstev
             End If
          Next
 
+
+         If SQLPeriod.Length = 0 Then SQLPeriod = "SELECT '' as PeriodName, 0 as Rok, 0 as Mesic WHERE 1 = 0 "
 
          SQLPeriod = "(" & SQLPeriod & ") as Period "
 
