@@ -73,6 +73,9 @@ Public Class ctlMenuSet
             iFRMLoaded = True
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            iFRMLoaded = False
+            iIDMenu = -1
+            DisableControls()
         Finally
             Database.Close(Reader, Cmd)
             ' This runs even after an error and after the baselines are reset, so the panel always
@@ -196,17 +199,17 @@ Public Class ctlMenuSet
             Cmd.Parameters.AddWithValue("@OrderIndex", nmOrderIndex.Value)
             Cmd.Parameters.AddWithValue("@ID", iIDMenu)
             Cmd.ExecuteNonQuery()
-        Catch ex As Exception
-            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
-        Finally
-            ' This Finally block runs whether or not the UPDATE succeeded. In both cases the
-            ' current values become the new baselines, the panel is reset and MenuSaved is raised.
-            Database.Close(Cmd)
             iPreviousTitle = txtNazev.Text
             iPreviousToolTip = txtToolTip.Text
             iPreviousPageSelected = cboObsah.SelectedItem.DataValue
             iPreviousOrderIndex = nmOrderIndex.Value
             iPreviousURL = txtURL.Text
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            ' This Finally block runs whether or not the UPDATE succeeded. In both cases the
+            ' panel is refreshed and MenuSaved is raised; baselines change only after a successful UPDATE.
+            Database.Close(Cmd)
             Call SetTlacitka()
             RaiseEvent MenuSaved(iIDMenu)
         End Try
