@@ -56,6 +56,9 @@ Public Class ctlMenuTree
         Dim myReader As SqlClient.SqlDataReader = Nothing
 
         Try
+            ' The constructor's first Init comes before the category combo has a selection: no
+            ' load and no error then.
+            If cboLanguage.SelectedItem Is Nothing OrElse cboMenuCategory.SelectedItem Is Nothing Then Exit Try
             myCmd.Connection = Core.NETCore.Database.Connection
             myCmd.CommandText = "SELECT ID,  Title FROM SHOP_Menu WITH (NOLOCK) WHERE  IDParent=-1 AND Lang=@Lang AND IDMenuCategory=@IDMenuCategory"
             myCmd.Parameters.AddWithValue("@Lang", cboLanguage.SelectedItem.DataValue)
@@ -77,6 +80,7 @@ Public Class ctlMenuTree
             ' root makes Add start at the top level and raises OnSelect with -1.
             ParentNode.Selected = True
         Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         Finally
             Core.NETCore.Database.Close(myReader, myCmd)
         End Try
@@ -217,6 +221,7 @@ Public Class ctlMenuTree
             myCmd.Parameters.AddWithValue("@ID", IDMenu)
             myCmd.ExecuteNonQuery()
         Catch
+            Throw
         Finally
             Core.NETCore.Database.Close(myCmd)
         End Try
