@@ -32,7 +32,8 @@ Public Class ctlPageEditor
     Private Sub CtlPages1_OnSelect(ByVal ID As Integer) Handles CtlPages1.OnSelect
         iIDPage = ID
         If ID = -1 Then
-            LoadPage()
+            HtmlEditor1.DocumentHTML = ""
+            OnSave()
         Else
             LoadPage()
         End If
