@@ -58,10 +58,11 @@ Public Class ctlPages
         Select Case e.Tool.Key
             Case "Add"
                 ' The grid is reloaded only when the dialog returns OK.
-                Dim oForm As New frmAddPage(Core.NETCore.Database.NewID("SHOP_Pages"), Ixleza.Controls.Enums.OpenModeList.Add)
-                If oForm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    Nacist()
-                End If
+                Using oForm As New frmAddPage(Core.NETCore.Database.NewID("SHOP_Pages"), Ixleza.Controls.Enums.OpenModeList.Add)
+                    If oForm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                        Nacist()
+                    End If
+                End Using
             Case "Edit"
                 Edit()
             Case "Delete"
@@ -90,9 +91,10 @@ Public Class ctlPages
     End Sub
 
     Private Sub Edit()
-        Dim oFormEdit As New frmAddPage(IxleZaGrid1.SelectedID, Ixleza.Controls.Enums.OpenModeList.Edit)
-        If oFormEdit.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Nacist()
-        End If
+        Using oFormEdit As New frmAddPage(IxleZaGrid1.SelectedID, Ixleza.Controls.Enums.OpenModeList.Edit)
+            If oFormEdit.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Nacist()
+            End If
+        End Using
     End Sub
 End Class
