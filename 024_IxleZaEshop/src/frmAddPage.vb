@@ -80,7 +80,7 @@ Public Class frmAddPage
             Dim sql As New Text.StringBuilder
             ' Excluding this page's own ID stops its saved address from counting as a clash with
             ' itself.
-            sql.AppendLine("SELECT count(*) FROM SHOP_PAGES WHERE seo like @word " & IIf(iID > 0, " AND id!=" & iID, ""))
+            sql.AppendLine("SELECT count(*) FROM SHOP_PAGES WHERE seo = @word " & IIf(iID > 0, " AND id!=" & iID, ""))
             cmd = New SqlCommand(sql.ToString, Database.Connection)
             cmd.Parameters.Add(New SqlParameter("@word", word))
             total = cmd.ExecuteScalar & ""
@@ -92,7 +92,7 @@ Public Class frmAddPage
                 i += 1
                 If i > 1 Then
                     If word.EndsWith(i - 1) Then
-                        word = word.TrimEnd(CChar((i - 1).ToString()))
+                        word = word.Substring(0, word.Length - (i - 1).ToString().Length)
                     End If
                     word &= i
                 End If
