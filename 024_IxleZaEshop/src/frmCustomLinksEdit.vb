@@ -5,6 +5,7 @@ Public Class frmCustomLinksEdit
     ''' -1 means the dialog adds a new link; any other value is the ID of the row being edited.
     ''' </summary>
     Private iID As Integer = -1
+    Private bUlozeno As Boolean = False
 
     Private Sub Nacist()
         Dim cmd As New SqlCommand
@@ -44,6 +45,8 @@ Public Class frmCustomLinksEdit
 
             If iID = -1 Then
                 newid = Core.NETCore.Database.NewID("SHOP_CustomLinks")
+                ' The dialog stays open when saving fails, so a retry updates this same row.
+                iID = newid
             End If
 
             ' When adding, the UPDATE targets the ID from NewID and changes a row only if one with
@@ -54,6 +57,7 @@ Public Class frmCustomLinksEdit
             cmd.Parameters.AddWithValue("@Link", Trim(txtOdkaz.Text))
 
             cmd.ExecuteNonQuery()
+            bUlozeno = True
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
@@ -77,7 +81,8 @@ Public Class frmCustomLinksEdit
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         Ulozit()
-        ' Ulozit handles its own errors, so OK is returned even when saving failed.
+        ' Ulozit handles its own errors; the dialog stays open when saving failed.
+        If Not bUlozeno Then Return
         Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
