@@ -11,6 +11,7 @@ Public Class frmDownloadsEdit
 
     Private iID As Integer = -1
     Private iFileName As String = ""
+    Private iSaved As Boolean = False
 
 #Region "Private Methods"
     Private Sub Nacist()
@@ -115,6 +116,7 @@ Public Class frmDownloadsEdit
             cmd.Parameters("@datumDo").Value = IIf(Me.chbDatumDo.Checked, Me.datumDo.Value, System.DBNull.Value)
 
             cmd.ExecuteNonQuery()
+            Me.iSaved = True
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         Finally
@@ -167,7 +169,9 @@ Public Class frmDownloadsEdit
     End Enum
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
+        Me.iSaved = False
         Me.Ulozit()
+        If Not Me.iSaved Then Exit Sub
         Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
