@@ -130,10 +130,9 @@ Public Class frmMarkSelection
         Application.DoEvents()
         Try
 
-            ' Lazy loading: a node with no children has nothing to load, and one with several is
-            ' already loaded. Only a single child is considered, and it is removed when it is the
-            ' -2 placeholder.
-            If ParentNode.Nodes.Count = 0 Or ParentNode.Nodes.Count > 1 Then Exit Try
+            ' Lazy loading: only a node whose single child is the -2 placeholder still has its
+            ' children to load; the placeholder is removed first. Any other node is left as it is.
+            If ParentNode.Nodes.Count <> 1 OrElse ParentNode.Nodes(0).DataKey <> -2 Then Exit Try
             If ParentNode.Nodes(0).DataKey = -2 Then ParentNode.Nodes.Remove(ParentNode.Nodes(0))
 
             Dim Request As New Core.TecDocProxy.ChildNodesAllLinkingTarget2Request
@@ -377,7 +376,7 @@ Public Class frmMarkSelection
             .Columns("State").CellDisplayStyle = Infragistics.Win.UltraWinGrid.CellDisplayStyle.FormattedText
             .Columns("TecDoc_ID").Header.Caption = "Brand ID" & vbNewLine & "(TecDoc)"
             .Columns("BrandName").Header.Caption = "Výrobce" & vbNewLine & "(TecDoc)"
-            .Columns("State").Header.Caption = "Brand ID" & vbNewLine & "(TecDoc)"
+            .Columns("State").Header.Caption = "Preference"
             .Columns("ParentState").Header.Caption = "Nastavení"
             .Columns("TecDoc_ID").Width = 100
             .Columns("BrandName").Width = 250
@@ -586,6 +585,8 @@ Public Class frmMarkSelection
         Else
             e.Row.Cells("State").Appearance.FontData.Bold = Infragistics.Win.DefaultableBoolean.False
             e.Row.Cells("State").Appearance.ForeColor = Color.DimGray
+            Dim wasLoaded As Boolean = iLoaded
+            iLoaded = False
             If iParentBrandsConfig IsNot Nothing Then
                 If iParentBrandsConfig.BrandsList.ContainsKey(e.Row.Cells("TecDoc_ID").Value) Then
                     e.Row.Cells("State").Value = iParentBrandsConfig.BrandsList.Item(e.Row.Cells("TecDoc_ID").Value).Configuration
@@ -595,6 +596,7 @@ Public Class frmMarkSelection
             Else
                 e.Row.Cells("State").Value = BrandPreferenceConfiguration.BrandConfiguration.BrandPreferences.View
             End If
+            iLoaded = wasLoaded
             e.Row.Cells("ParentState").Value = "Podle nadřízené větve"
         End If
     End Sub
