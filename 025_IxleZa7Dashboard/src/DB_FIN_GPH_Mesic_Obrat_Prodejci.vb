@@ -72,7 +72,7 @@ Public Class DB_FIN_GPH_Mesic_Obrat_Prodejci
             UC1.Legend.SpanPercentage = 30
             UC1.Legend.Visible = PO.ShowLegend
             UC1.TitleTop.Visible = True
-            UC1.TitleTop.Text = "Obrat - ZBOŽÍ"
+            UC1.TitleTop.Text = "Obrat - PRODEJCI"
 
             ' The table name must match the one given in bg_DoWork. If bg_DoWork threw, reading
             ' e.Result throws here and the Catch handles it.
