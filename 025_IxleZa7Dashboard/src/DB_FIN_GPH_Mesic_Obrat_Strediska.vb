@@ -34,8 +34,8 @@ Public Class DB_FIN_GPH_Mesic_Obrat_Strediska
     ''' </summary>
     Public Overrides Sub InitPane()
 
-        ' A refresh requested while a load is running is dropped, not queued, so it does not pick
-        ' up options changed during that load.
+        ' A refresh requested while a load is running is dropped; the completion handler starts a
+        ' new load when a chart enabled during that load has no table.
         If bg.IsBusy Then Exit Sub
         ' The start event is raised only when a worker is about to start, so every OnLoadStart is
         ' followed by exactly one OnLoadEnd from the completion handler.
@@ -130,12 +130,18 @@ Public Class DB_FIN_GPH_Mesic_Obrat_Strediska
     ''' Zobrazeni dat
     ''' </summary>
     Private Sub bg_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bg.RunWorkerCompleted
+        Dim Reload As Boolean = False
         Try
             ' The panel may be closed while the worker runs; in that case the charts are not
             ' touched.
             If IsDisposed Then Exit Sub
 
-            If PO.ViewGoods Then
+            ' A chart enabled while the worker ran has no table in the result, so the load is
+            ' repeated with the current options.
+            Reload = (PO.ViewGoods AndAlso Not DirectCast(e.Result, DataSet).Tables.Contains("Zbozi")) OrElse
+                     (PO.ViewServices AndAlso Not DirectCast(e.Result, DataSet).Tables.Contains("Sluzby"))
+
+            If PO.ViewGoods AndAlso Not Reload Then
                 UC1.ChartType = PO.ChartType
                 UC1.Legend.DataAssociation = Infragistics.UltraChart.Shared.Styles.ChartTypeData.ItemLabels
                 UC1.Legend.Location = Infragistics.UltraChart.Shared.Styles.LegendLocation.Right
@@ -153,7 +159,7 @@ Public Class DB_FIN_GPH_Mesic_Obrat_Strediska
                 UC1.DataBind()
             End If
 
-            If PO.ViewServices Then
+            If PO.ViewServices AndAlso Not Reload Then
                 UC2.ChartType = PO.ChartType
                 UC2.Legend.DataAssociation = Infragistics.UltraChart.Shared.Styles.ChartTypeData.ItemLabels
                 UC2.Legend.Location = Infragistics.UltraChart.Shared.Styles.LegendLocation.Right
@@ -175,6 +181,7 @@ Public Class DB_FIN_GPH_Mesic_Obrat_Strediska
             ' Runs even after an error or early exit, so OnLoadEnd always restores chart
             ' visibility after OnLoadStart hid both charts.
             RaiseOnLoadEnd()
+            If Reload Then InitPane()
         End Try
 
     End Sub
