@@ -114,7 +114,7 @@ Public Class DB_FIN_GPH_Rok_ObratPlan_Strediska
 
     Public Overrides Sub OnLoadCustom()
       Me.YearsBack = Me.GetValueInteger("YearsBack", 0)
-      Me.ChartType = CType(Me.GetValueInteger("ChartType", 0), Infragistics.UltraChart.Shared.Styles.ChartType)
+      Me.ChartType = CType(Me.GetValueInteger("ChartType", 20), Infragistics.UltraChart.Shared.Styles.ChartType)
       Me.BranchGroupMode = Me.GetValueInteger("BranchGroupMode", Core.NETCore.BI.CompanyBussinesInfo.BranchGroupMode.Plan)
       Me.ShowProfit = Me.GetValueBoolean("ShowProfit", False)
       Me.FontSize = Me.GetValueInteger("FontSize", 10)
