@@ -146,9 +146,8 @@ Public Class DB_FIN_HlidaniObratuZakazniku
         Next
 
         ' The shape of the result decides the grid's bands: a flat table gives one band, the
-        ' DataSet gives regions as band 0 and customers as band 1. InitializeLayout reads
-        ' GroupByRegion again and must get the same value, or its band setup will not match the
-        ' data.
+        ' DataSet gives regions as band 0 and customers as band 1. InitializeLayout sets up the
+        ' bands from the band count of the bound data.
         If PO.GroupByRegion = False Then
             e.Result = dt
 
@@ -187,7 +186,7 @@ Public Class DB_FIN_HlidaniObratuZakazniku
     Private Sub IxleZaGrid1_InitializeLayout(sender As Object, e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles IxleZaGrid1.InitializeLayout
         e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
 
-        If PO.GroupByRegion = False Then
+        If e.Layout.Bands.Count < 2 Then
 
             With e.Layout.Bands(0)
                 .Override.AllowRowFiltering = Infragistics.Win.DefaultableBoolean.False
