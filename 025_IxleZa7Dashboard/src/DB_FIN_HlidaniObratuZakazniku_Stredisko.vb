@@ -185,8 +185,8 @@ Public Class DB_FIN_HlidaniObratuZakazniku_Stredisko
             End Select
         Next
 
-        ' The result is either a DataTable or a DataSet. InitializeLayout must read the same
-        ' GroupByRegion value, or it will look for bands and columns that are not there.
+        ' The result is either a DataTable or a DataSet. InitializeLayout picks its layout from
+        ' the bands this result produces.
         If PO.GroupByRegion = False Then
             e.Result = dtTopCustomer
         Else
@@ -240,7 +240,7 @@ Public Class DB_FIN_HlidaniObratuZakazniku_Stredisko
         ' Columns stretch to fill the pane. StateImg keeps its locked 25-pixel width.
         e.Layout.AutoFitStyle = AutoFitStyle.ResizeAllColumns
 
-        If PO.GroupByRegion = False Then
+        If e.Layout.Bands.Count < 2 Then
 
             With e.Layout.Bands(0)
                 .Override.AllowRowFiltering = DefaultableBoolean.[False]
@@ -484,6 +484,12 @@ Public Class DB_FIN_HlidaniObratuZakazniku_Stredisko
 
                     .Hidden = IIf(PO.ViewSaleRepresentant, False, True)
                 End With
+
+                .Columns("CustomerPaymentDays").Hidden = IIf(PO.CustomerPaymentDays, False, True)
+                .Columns("MarginCurrent").Hidden = IIf(PO.MarginCurrent, False, True)
+                .Columns("MarginAvgReference").Hidden = IIf(PO.MarginAvgReference, False, True)
+                .Columns("MarginCurrentPercent").Hidden = IIf(PO.MarginCurrentPercent, False, True)
+                .Columns("Efficiency").Hidden = IIf(PO.Efficiency, False, True)
 
                 e.Layout.Override.CellAppearance.FontData.SizeInPoints = PO.FontSize
 
