@@ -269,7 +269,7 @@ Public Class DB_FIN_Mesic_ObratMarzePlan_Celkovy_Strediska : Inherits IDashboard
                 .Format = "# ### ##0"
                 .CellAppearance.FontData.Bold = Infragistics.Win.DefaultableBoolean.True
                 .Hidden = CBool(IIf(PO.ViewTurnoverPlan = True, False, True))
-                DataGrid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Count, .Key, IxleZaGrid.SummaryField.SummaryFormat.Number)
+                DataGrid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, .Key, IxleZaGrid.SummaryField.SummaryFormat.Number)
             End With
             With .Columns("Obrat")
                 .Header.Caption = "Obrat"
@@ -277,7 +277,7 @@ Public Class DB_FIN_Mesic_ObratMarzePlan_Celkovy_Strediska : Inherits IDashboard
                 .Format = "# ### ##0"
                 .CellAppearance.FontData.Bold = Infragistics.Win.DefaultableBoolean.True
                 .Hidden = CBool(IIf(PO.ViewTurnover = True, False, True))
-                DataGrid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Count, .Key, IxleZaGrid.SummaryField.SummaryFormat.Number)
+                DataGrid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, .Key, IxleZaGrid.SummaryField.SummaryFormat.Number)
             End With
             With .Columns("PlneniObrat")
                 .Header.Caption = "Obrat (plnění)"
@@ -290,7 +290,7 @@ Public Class DB_FIN_Mesic_ObratMarzePlan_Celkovy_Strediska : Inherits IDashboard
                 .CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
                 .Format = "# ### ##0"
                 .Hidden = CBool(IIf(PO.ViewProfitPlan = True, False, True))
-                DataGrid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Count, .Key, IxleZaGrid.SummaryField.SummaryFormat.Number)
+                DataGrid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, .Key, IxleZaGrid.SummaryField.SummaryFormat.Number)
             End With
             With .Columns("Marze")
                 .Header.Caption = "Marže"
@@ -298,7 +298,7 @@ Public Class DB_FIN_Mesic_ObratMarzePlan_Celkovy_Strediska : Inherits IDashboard
                 .Format = "# ### ##0"
                 .CellAppearance.FontData.Bold = Infragistics.Win.DefaultableBoolean.True
                 .Hidden = CBool(IIf(PO.ViewProfit = True, False, True))
-                DataGrid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Count, .Key, IxleZaGrid.SummaryField.SummaryFormat.Number)
+                DataGrid.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, .Key, IxleZaGrid.SummaryField.SummaryFormat.Number)
             End With
             With .Columns("PlneniMarze")
                 .Header.Caption = "Marže (plnění)"
