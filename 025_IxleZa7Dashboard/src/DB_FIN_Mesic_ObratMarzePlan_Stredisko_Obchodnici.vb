@@ -187,6 +187,13 @@ Public Class DB_FIN_Mesic_ObratMarzePlan_Stredisko_Obchodnici
                 .Header.Caption = "Typ"
             End With
 
+            With .Columns("PlanObrat")
+                .Header.Caption = "Obrat (plán)"
+                .CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
+                .Format = "# ### ##0"
+                .Hidden = IIf(PO.ViewTurnoverPlan = True, False, True)
+            End With
+
             With .Columns("Obrat")
                 .Header.Caption = "Obrat"
                 .CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
