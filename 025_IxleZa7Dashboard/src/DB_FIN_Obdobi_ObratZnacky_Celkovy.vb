@@ -58,11 +58,11 @@ Public Class DB_FIN_Obdobi_ObratZnacky_Celkovy
             ' and DateTo apply only to Period.
             Select Case PO.PeriodType
                 Case Core.NETCore.BI.Enums.PeriodSelectionType.Period
-                    bi = New Core.NETCore.BI.CompanyBussinesInfo(PO.DateFrom, PO.DateTo, Core.NETCore.BI.CompanyBussinesInfo.TurnoverTypes.InvoicesVAT_CLA)
+                    bi = New Core.NETCore.BI.CompanyBussinesInfo(PO.DateFrom, PO.DateTo, PO.ViewTurnoverBy)
                 Case Core.NETCore.BI.Enums.PeriodSelectionType.Month
-                    bi = New Core.NETCore.BI.CompanyBussinesInfo(years, months, Core.NETCore.BI.CompanyBussinesInfo.TurnoverTypes.InvoicesVAT_CLA)
+                    bi = New Core.NETCore.BI.CompanyBussinesInfo(years, months, PO.ViewTurnoverBy)
                 Case Else
-                    bi = New Core.NETCore.BI.CompanyBussinesInfo(years, months, Core.NETCore.BI.CompanyBussinesInfo.TurnoverTypes.InvoicesVAT_CLA)
+                    bi = New Core.NETCore.BI.CompanyBussinesInfo(years, months, PO.ViewTurnoverBy)
             End Select
             Til = bi.TurnoverByBrands(PO.FilteredInBrands, PO.FilteredOutBrands)
 
