@@ -65,11 +65,11 @@ Public Class DB_FIN_Obdobi_ObratZnacky_Obchodnik
         ' Every period type other than PeriodRange uses the year and month taken from MonthsBack.
         Select Case PO.PeriodType
             Case Enums.PeriodSelectionType.PeriodRange
-                _CI = New CompanyBussinesInfo(PO.DateFrom, PO.DateTo, CompanyBussinesInfo.TurnoverTypes.Turnover_Flat)
+                _CI = New CompanyBussinesInfo(PO.DateFrom, PO.DateTo, PO.ViewTurnoverBy)
             Case Enums.PeriodSelectionType.MonthsBack
-                _CI = New CompanyBussinesInfo(msd.Year, msd.Month, CompanyBussinesInfo.TurnoverTypes.Turnover_Flat)
+                _CI = New CompanyBussinesInfo(msd.Year, msd.Month, PO.ViewTurnoverBy)
             Case Else
-                _CI = New CompanyBussinesInfo(msd.Year, msd.Month, CompanyBussinesInfo.TurnoverTypes.Turnover_Flat)
+                _CI = New CompanyBussinesInfo(msd.Year, msd.Month, PO.ViewTurnoverBy)
         End Select
 
         ' Each key is an integer that InitializeLayout also passes to Users.User.JmenoUzivatele.
