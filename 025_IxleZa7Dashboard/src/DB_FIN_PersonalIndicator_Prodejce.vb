@@ -80,10 +80,11 @@ Public Class DB_FIN_PersonalIndicator_Prodejce
                 lblObratProdejce.Text = Format(pTurnoverE.Profit(PO.UseSignificance) + staf, "# ### ##0") & " " & curSymbol
                 ' The month projection scales profit by working days. For example, 40 000 after
                 ' 10.5 of 21 days gives 40 000 / 10.5 * 21 = 80 000.
-                lblObratProdejcePredpoklad.Text = Format((pTurnoverE.Profit(PO.UseSignificance) + staf) / pcurrInfo.WorkDaysInMonthUsed * pcurrInfo.WorkDaysInMonth, "# ### ##0") & " " & curSymbol
+                ' When no working day has been used yet, the projection shows 0 instead of dividing.
+                lblObratProdejcePredpoklad.Text = Format(If(pcurrInfo.WorkDaysInMonthUsed > 0, (pTurnoverE.Profit(PO.UseSignificance) + staf) / pcurrInfo.WorkDaysInMonthUsed * pcurrInfo.WorkDaysInMonth, 0), "# ### ##0") & " " & curSymbol
 
                 lblObratFirma.Text = Format((pTurnover.Profit(PO.UseSignificance)), "# ### ##0") & " " & curSymbol
-                lblObratFirmaPredpoklad.Text = Format((pTurnover.Profit(PO.UseSignificance) / pcurrInfo.WorkDaysInMonthUsed) * pcurrInfo.WorkDaysInMonth, "# ### ##0") & " " & curSymbol
+                lblObratFirmaPredpoklad.Text = Format(If(pcurrInfo.WorkDaysInMonthUsed > 0, (pTurnover.Profit(PO.UseSignificance) / pcurrInfo.WorkDaysInMonthUsed) * pcurrInfo.WorkDaysInMonth, 0), "# ### ##0") & " " & curSymbol
                 'den
                 pStatistics = New Core.NETCore.BI.CompanyBussinesInfo(pYear, pMonth, pDay, PO.ViewTurnoverBy)
                 ' The figures from here on cover only day pDay of the shifted month.
@@ -147,7 +148,7 @@ Public Class DB_FIN_PersonalIndicator_Prodejce
             OwnerPane = Pane
         End Sub
         ''' <summary>
-        ''' UseSignificance is not loaded here, so it keeps its default of True.
+        ''' UseSignificance is loaded here and defaults to True.
         ''' </summary>
         Public Overrides Sub OnLoadCustom()
             MonthsBack = GetValueInteger("MonthsBack", 0)
@@ -156,6 +157,7 @@ Public Class DB_FIN_PersonalIndicator_Prodejce
             ' The turnover type is stored as an integer and defaults to TrzbaBezDPH.
             ViewTurnoverBy = GetValueInteger("ViewTurnoverBy", Core.NETCore.BI.CompanyBussinesInfo.TurnoverTypes.TrzbaBezDPH)
             ShowLegend = GetValueBoolean("ShowLegend", True)
+            UseSignificance = GetValueBoolean("UseSignificance", True)
         End Sub
 
         Public Overrides Sub OnSaveCustom()
@@ -164,6 +166,7 @@ Public Class DB_FIN_PersonalIndicator_Prodejce
             SaveValueInteger("FontSize", FontSize)
             SaveValueInteger("ViewTurnoverBy", ViewTurnoverBy)
             SaveValueBoolean("ShowLegend", ShowLegend)
+            SaveValueBoolean("UseSignificance", UseSignificance)
         End Sub
 
         Private _MonthsBack As Integer = 0
