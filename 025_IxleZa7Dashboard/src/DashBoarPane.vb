@@ -301,8 +301,8 @@ Public MustInherit Class DashBoarPane
 
 #Region " AutoRefershInterval {get;set} "
     ''' <summary>
-    ''' This starting value is not pushed to the timer. The timer interval changes only when the
-    ''' setter below runs.
+    ''' This starting value is pushed to the timer, clamped to the minimum, when the pane is
+    ''' created. The timer interval changes only when the setter below runs.
     ''' </summary>
     Private iAutoRefreshInterval As Integer = 5
     Public Property AutoRefreshInterval() As Integer
@@ -323,6 +323,10 @@ Public MustInherit Class DashBoarPane
             End If
         End Set
     End Property
+
+    Protected Sub New()
+        Me.AutoRefreshInterval = iAutoRefreshInterval
+    End Sub
 #End Region
 
 #Region " AutoRefreshIntervalMinimum {get;set} "
@@ -404,7 +408,7 @@ Public MustInherit Class DashBoarPane
     ''' </remarks>
     Public Overloads Function Clone(ByVal DataID As String) As Object
 
-        ' The clone gets its own RefreshTimer, disabled and with the default interval.
+        ' The clone gets its own RefreshTimer, disabled and with the starting interval.
         ' UserGroup, Position, SupportExport and the refresh settings are not copied and keep
         ' their defaults.
         Dim c = New Cloned
@@ -424,6 +428,7 @@ Public MustInherit Class DashBoarPane
             ' Control, ControlHolder and Configuration are copied as references, so the clone
             ' and this pane share these objects.
             .Control = Me.Control
+            .ControlHolder.Dispose()
             .ControlHolder = Me.ControlHolder
             .SortIndex = Me.SortIndex
             .Visible = Me.Visible
