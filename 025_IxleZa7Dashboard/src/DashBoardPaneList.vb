@@ -10,7 +10,7 @@ Public Class DashBoardPaneList
         Public Shared Sub ShowConfig(ByVal Parent As Ixleza.Controls.IForm, ByRef item As DashBoardPaneHolder)
             Try
                 If StaticForms.ConfigForm Is Nothing Then StaticForms.ConfigForm = New DashboardPaneConfig Else If StaticForms.ConfigForm.IsDisposed Then StaticForms.ConfigForm = New DashboardPaneConfig
-                Dim NewPoint = Parent.PointToScreen(Parent.Location)
+                Dim NewPoint = Parent.Location
                 ' Places the window at the bottom-right of the parent with a 5-pixel margin. For
                 ' example, NewPoint (100, 50), a parent of 800 x 600 and a window of 300 x 200
                 ' give (100 + 800 - 300 - 5, 50 + 600 - 200 - 5) = (595, 445).
@@ -797,7 +797,7 @@ Public Class DashBoardPaneList
         Try
             ' Rows are removed and written under IDUser, while LoadConfiguration reads rows for
             ' the logged-in user. The saved layout is only read back when IDUser holds that user's
-            ' ID; the parameterless constructor sets it to -1.
+            ' ID; the parameterless constructor sets it to the logged-in user's ID.
             Command.CommandText = "DELETE UZIVATELE_DashboardPanes WHERE isnull(ID_Profil,-1)=" & IDProfile & " AND ID_Uzivatel=" & IDUser
             Command.ExecuteNonQuery()
             For Each item As DashBoarPane In ActivePanes
@@ -954,7 +954,7 @@ Public Class DashBoardPaneList
     ''' user ID is not 0; the stored layout is always loaded.
     ''' </summary>
     Public Sub New()
-        Me.New(-1, -1, CurrentConnection.mdCurrent.User.ID <> 0)
+        Me.New(CurrentConnection.mdCurrent.User.ID, -1, CurrentConnection.mdCurrent.User.ID <> 0)
     End Sub
     ''' <summary>
     ''' LoadAllPanes runs before LoadConfiguration. The two lists are independent: active panes are
