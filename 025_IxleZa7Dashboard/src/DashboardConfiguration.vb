@@ -114,22 +114,26 @@ Public Class DashboardConfiguration
             ActiveConfig.SaveConfiguration()
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Me.DialogResult = Windows.Forms.DialogResult.None
         End Try
 
 
     End Sub
 
     Private Sub DashbordConfiguration_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' This runs on every close, including Zavřít. Saving below uses only ActivePanes.
-        ActiveConfig.ClearAllPanes()
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Me.Ulozit()
+                ' A failed save keeps the form open.
+                If Me.DialogResult <> Windows.Forms.DialogResult.OK Then e.Cancel = True
             Else
                 ' A failed check keeps the form open.
                 e.Cancel = True
             End If
         End If
+        ' This runs on every close that goes on, including Zavřít; a form kept open keeps its
+        ' catalogue. Saving above uses only ActivePanes.
+        If Not e.Cancel Then ActiveConfig.ClearAllPanes()
 
     End Sub
     Private Function ValidateForm() As Boolean
