@@ -16,8 +16,9 @@ Public Class PCL
     End Property
 
     Public Sub ConfigureGroupPermission(IDSkupina As Integer) Implements IDashboardUI.ConfigureGroupPermission
-        Dim u As New GroupsPermission(IDSkupina)
-        ' Blocks until the dialog closes; its result is not used.
-        u.ShowDialog()
+        Using u As New GroupsPermission(IDSkupina)
+            ' Blocks until the dialog closes; its result is not used.
+            u.ShowDialog()
+        End Using
     End Sub
 End Class
