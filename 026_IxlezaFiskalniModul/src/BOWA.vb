@@ -328,7 +328,7 @@ Public Class BOWA
         ' Clearing, adding and selecting items in Nacist raise this event. The guard skips the
         ' database read until the first load has finished. FrmLoaded is never reset, so a later
         ' Nacist call does run this handler when it sets SelectedIndex.
-        If FrmLoaded Then
+        If FrmLoaded AndAlso cboTypOperace.SelectedItem IsNot Nothing Then
 
             Dim DokladInfo As DokladInfo
 
@@ -542,6 +542,7 @@ Public Class BOWA
 
             Case True
 
+                If cboTypOperace.SelectedItem Is Nothing Then Return False
                 Select Case CInt(cboTypOperace.SelectedItem.DataValue)
 
                     Case TypOperace.VkladDoPokladny
@@ -658,6 +659,7 @@ Public Class BOWA
         Dim SQLReader As SqlClient.SqlDataReader = SQLCmd.ExecuteReader
         Dim InfoAboutDoklad As DokladInfo
 
+        Try
         If SQLReader.Read Then
             InfoAboutDoklad.Castka = Database.cSysnum(SQLReader.Item("Castka"))
             InfoAboutDoklad.Ucel = Trim(SQLReader.Item("Ucel") & "")
@@ -680,7 +682,9 @@ Public Class BOWA
             InfoAboutDoklad.IDMena = Core.Setting.SettingForMenaKurz.HlavniObchodniMena
         End If
 
+        Finally
         Database.Close(SQLReader, SQLCmd)
+        End Try
 
         Return InfoAboutDoklad
 
