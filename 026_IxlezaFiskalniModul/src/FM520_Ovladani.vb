@@ -146,6 +146,7 @@ Public Class FM520_Ovladani
                 MsgboxTranslated("Chyba : " & NavratovyStav.ToString, MsgBoxStyle.OkOnly, Nothing, "")
             End If
         End If
+        vyb.Dispose()
 
         fiskal.Close()
     End Sub
@@ -256,6 +257,7 @@ Public Class FM520_Ovladani
             FM520Control.AktualniSmena(FiscalRegister.GetComputerInfo.ComputerName) = vyb.AktualniSmena
             NacistInfo()
         End If
+        vyb.Dispose()
 
     End Sub
 
