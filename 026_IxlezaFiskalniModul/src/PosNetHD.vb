@@ -181,13 +181,18 @@ Public Class PosNetHD
 
     End Sub
     ''' <summary>
-    ''' An original needs a purpose that is not blank after trimming; a copy skips that check.
+    ''' An original needs a payment type and a purpose that is not blank after trimming; a copy
+    ''' skips those checks.
     ''' </summary>
     Public Function Print() As Boolean
         Select Case iPrintKopie
             Case False
                 Select Case iTypPokladnihoDokladu
                     Case TypPokladnihoDokladu.PrijmovyPokladniDoklad
+                        If cboVkladPaymentType.SelectedItem Is Nothing Then
+                            Ixleza.Controls.UI.MsgboxTranslated("Vyberte typ platby.", MsgBoxStyle.Information, Nothing, "")
+                            Return False
+                        End If
                         If Trim(txtVkladUcel.Text).Length > 0 Then
                             PrintVklad(iPrintKopie)
                             Return True
@@ -196,6 +201,10 @@ Public Class PosNetHD
                             Return False
                         End If
                     Case TypPokladnihoDokladu.VydajovyPokladniDoklad
+                        If cboVyberPaymentType.SelectedItem Is Nothing Then
+                            Ixleza.Controls.UI.MsgboxTranslated("Vyberte typ platby.", MsgBoxStyle.Information, Nothing, "")
+                            Return False
+                        End If
                         If Trim(txtVyberUcel.Text).Length > 0 Then
                             PrintVyber(iPrintKopie)
                             Return True
