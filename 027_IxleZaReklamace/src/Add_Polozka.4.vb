@@ -98,9 +98,9 @@ Partial Public Class Add_Polozka
                               "DT_Posouzeni=" & Core.NETCore.Database.cSQLDat(DT_Posouzeni.Value) & ", " & _
                               "DT_PrijetiZbozi=" & Core.NETCore.Database.cSQLDat(DTDoruceno.Value) & ", " & _
                               "CH_Posouzeno=" & IIf(ChkPosouzeno.Checked = True, 1, 0) & ", " & _
-                              "ID_DuvodVraceni=" & IIf(CboDuvodVraceni.SelectedItem Is Nothing, -1, CboDuvodVraceni.SelectedItem.DataValue) & ", " & _
-                              "ID_DuvodNeuznani=" & IIf(CboDuvodNeuznani.SelectedItem Is Nothing, -1, CboDuvodNeuznani.SelectedItem.DataValue) & ", " & _
-                              "ID_DuvodKulance=" & IIf(CboDuvodKulanc.SelectedItem Is Nothing, -1, CboDuvodKulanc.SelectedItem.DataValue) & ", " & _
+                              "ID_DuvodVraceni=" & If(CboDuvodVraceni.SelectedItem Is Nothing, -1, CboDuvodVraceni.SelectedItem.DataValue) & ", " & _
+                              "ID_DuvodNeuznani=" & If(CboDuvodNeuznani.SelectedItem Is Nothing, -1, CboDuvodNeuznani.SelectedItem.DataValue) & ", " & _
+                              "ID_DuvodKulance=" & If(CboDuvodKulanc.SelectedItem Is Nothing, -1, CboDuvodKulanc.SelectedItem.DataValue) & ", " & _
                               "Kulance_Spoluucast=" & cSQLnum(nm_Spoluucast.Value) & ", " & _
                               "Cena_Odkup=" & cSQLnum(nmCenaOdkup.Value) & ", " & _
                               "ID_Posouzeni=" & iTypPosouzeni & ", " & _
