@@ -251,7 +251,7 @@ Partial Public Class Add_Polozka
             MsgboxTranslated("Položka nemá nastavenu cenu pro odkup. Nejdříve je potřeba stanovit cenu odkupu.", MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
-        If NETCore.ZpetneListy.Polozka.IDVydejka(Me.iID) > 0 Then
+        If NETCore.ZpetneListy.Polozka.IDPrijemka(Me.iID) > 0 Then
             MsgboxTranslated("Položka je již zapsána na skladu pro odkup zboží. Položku nelze zapsat podruhé.", MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         End If
