@@ -187,7 +187,7 @@ Partial Public Class Add_Reklamace
         dtDOD_Posouzeni.Enabled = chkDOD_Posouzeni.Checked
         optDOD_Neuznano.Enabled = chkDOD_Posouzeni.Checked
         optDOD_Uznano.Enabled = chkDOD_Posouzeni.Checked
-        cboDOD_IDDuvodNeuznani.Enabled = chkDOD_Posouzeni.Checked
+        cboDOD_IDDuvodNeuznani.Enabled = chkDOD_Posouzeni.Checked AndAlso optDOD_Neuznano.Checked
 
         dtDOD_Likvidace.Enabled = chkDOD_Likvidace.Checked
 
@@ -333,31 +333,35 @@ Partial Public Class Add_Reklamace
 
 
     Private Sub Btn_Res_Dobropis_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim frm As New Res_Dobropis
-        frm.Tag = iIDReklamace
-        frm.i_ID_Kontakt = AX_Zakaznik1.IDKontakt
-        frm.Nacist()
-        If frm.ShowDialog() = DialogResult.OK Then
-        End If
+        Using frm As New Res_Dobropis
+            frm.Tag = iIDReklamace
+            frm.i_ID_Kontakt = AX_Zakaznik1.IDKontakt
+            frm.Nacist()
+            If frm.ShowDialog() = DialogResult.OK Then
+            End If
+        End Using
     End Sub
 
 
     Private Sub Btn_Res_Oprava_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Res_Oprava.Click
-        Dim frm As New Res_Oprava(iIDReklamace)
-        If frm.ShowDialog() = DialogResult.OK Then
-        End If
+        Using frm As New Res_Oprava(iIDReklamace)
+            If frm.ShowDialog() = DialogResult.OK Then
+            End If
+        End Using
     End Sub
 
     Private Sub Btn_Res_Vymena_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Res_Vymena.Click
-        Dim frm As New Res_Vymena(iIDReklamace)
-        If frm.ShowDialog() = DialogResult.OK Then
-        End If
+        Using frm As New Res_Vymena(iIDReklamace)
+            If frm.ShowDialog() = DialogResult.OK Then
+            End If
+        End Using
     End Sub
 
     Private Sub Btn_Res_Zaslzpet_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Res_Zaslzpet.Click
-        Dim frm As New Res_Vraceni(iIDReklamace)
-        If frm.ShowDialog() = DialogResult.OK Then
-        End If
+        Using frm As New Res_Vraceni(iIDReklamace)
+            If frm.ShowDialog() = DialogResult.OK Then
+            End If
+        End Using
     End Sub
 
     Private Sub Btn_Res_Vymena_Prevod_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Res_Vymena_Prevod.Click
