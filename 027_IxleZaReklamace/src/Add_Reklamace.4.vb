@@ -113,10 +113,10 @@ Partial Public Class Add_Reklamace
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            ' Any error while opening the linked document is swallowed.
+            ' Any error while opening the linked document is shown to the user.
             Core.NETCore.Doklady.UniversalController.Open(iIDDoklad)
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
