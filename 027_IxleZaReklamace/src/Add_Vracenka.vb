@@ -8,6 +8,7 @@ Public Class Add_Vracenka
     Private AddNewMode As Boolean = False
     Private iID As Integer = -1
     Private Loaded As Boolean = False
+    Private UlozeniSelhalo As Boolean = False
 
 
     ''' <summary>
@@ -109,6 +110,7 @@ Public Class Add_Vracenka
         Application.DoEvents()
 
         Dim cmd As SqlCommand
+        UlozeniSelhalo = False
         Try
 
             ' Saving a new slip also writes its final number, server date, user and branch. Saving
@@ -152,6 +154,7 @@ Public Class Add_Vracenka
             ' the slip instead of deleting it.
             AddNewMode = False
         Catch ex As Exception
+            UlozeniSelhalo = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodInfo.GetCurrentMethod)
         End Try
         Application.DoEvents()
@@ -181,6 +184,7 @@ Public Class Add_Vracenka
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
+                    If UlozeniSelhalo Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
@@ -206,6 +210,7 @@ Public Class Add_Vracenka
         If Me.AddNewMode Then
             If MsgboxTranslated("Zpětný list zatím není uložen. Přejete si zpětný list uložit?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Nothing, "") = MsgBoxResult.Yes Then
                 Ulozit()
+                Cancel = UlozeniSelhalo
             Else
                 Cancel = True
             End If
@@ -222,6 +227,7 @@ Public Class Add_Vracenka
         If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(831) Then Exit Sub
 
         Ulozit()
+        If UlozeniSelhalo Then Exit Sub
 
         Core.NETCore.ZpetneListy.ZapisNaSklad.WriteOnStock(iID)
         Me.Synaptic_Vracenky_Polozky1.Nacist()
