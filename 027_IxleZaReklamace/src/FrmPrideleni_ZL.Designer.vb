@@ -156,7 +156,7 @@ Partial Class FrmPrideleni_ZL
         Me.nm_Limit.Location = New System.Drawing.Point(196, 94)
         Me.nm_Limit.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.nm_Limit.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.nm_Limit.MaskInput = "nn"
+        Me.nm_Limit.MaskInput = "nnn"
         Me.nm_Limit.MaxValue = 365
         Me.nm_Limit.MinValue = 0
         Me.nm_Limit.Name = "nm_Limit"
