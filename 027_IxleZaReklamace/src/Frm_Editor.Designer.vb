@@ -506,7 +506,7 @@ Partial Class Frm_Editor
         Me.BtnStorno.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.BtnStorno.AutoTranslate = True
         Me.BtnStorno.ButtonStyle = CType(20, Infragistics.Win.UIElementButtonStyle)
-        Me.BtnStorno.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.BtnStorno.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.BtnStorno.Location = New System.Drawing.Point(856, 9)
         Me.BtnStorno.Name = "BtnStorno"
         Me.BtnStorno.ShowOutline = False
