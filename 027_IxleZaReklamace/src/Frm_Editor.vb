@@ -227,7 +227,8 @@ Public Class Frm_Editor
                                                "(Datum_Splatnost < @DatumDo) and Je_Uhrazeno=0 AND (ID_DruhDokladu=1)", Database.Connection)
         SQLCmd.Parameters.AddWithValue("@DatumOd", CStr(cDateFrom))
         SQLCmd.Parameters.AddWithValue("@DatumDo", CStr(cDateTo))
-        Dim Result As Double = SQLCmd.ExecuteScalar & ""
+        Dim Scalar As Object = SQLCmd.ExecuteScalar
+        Dim Result As Double = If(Scalar Is Nothing OrElse IsDBNull(Scalar), 0.0, CDbl(Scalar))
         Database.Close(SQLCmd)
         Return Result
     End Function
@@ -512,8 +513,8 @@ Public Class Frm_Editor
 #Region "Ukonceni"
 
     ''' <summary>
-    ''' The designer gives this button DialogResult OK. Setting Cancel here before Close makes
-    ''' FormClosing skip the selection check, and Esc (CancelButton) goes through this handler too.
+    ''' The designer gives this button DialogResult Cancel, so FormClosing skips the selection
+    ''' check, and Esc (CancelButton) goes through this handler too.
     ''' </summary>
     Private Sub BtnStorno_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnStorno.Click
         Me.DialogResult = DialogResult.Cancel
