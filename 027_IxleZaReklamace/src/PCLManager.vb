@@ -63,6 +63,7 @@ Public Class PCLReklamace
                 ' modeless.
                 Database.Close(cmd)
             End Try
+            Return ID
         End If
     End Function
 
@@ -123,6 +124,7 @@ Public Class PCLZpetneListy
             Finally
                 Database.Close(cmd)
             End Try
+            Return ID
         End If
     End Function
 
