@@ -166,8 +166,9 @@ Partial Public Class Prideleni_ZL
                 Case "Export"
                     DataExporter.ExportGrid(Grd)
             End Select
-        Catch
-
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Me.Nacist()
         End Try
     End Sub
 
