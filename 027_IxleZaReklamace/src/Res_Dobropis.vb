@@ -90,8 +90,8 @@ Public Class Res_Dobropis
     Private Sub Btn_Otevrit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Otevrit.Click
         Try
             UniversalController.Open(Me.i_ID_Dobropis)
-        Catch
-
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
