@@ -10,6 +10,7 @@ Imports Core.CoreOld.Enums
 Public Class Res_Oprava : Inherits Ixleza.Controls.IForm
 
     Private iID As Integer = -1
+    Private bUlozeno As Boolean = False
 
     Public Sub New(ByVal ID As Integer)
         Me.InitializeComponent()
@@ -42,8 +43,9 @@ Public Class Res_Oprava : Inherits Ixleza.Controls.IForm
     End Sub
 
     Public Sub Ulozit()
-        ' Any failure goes to ErrorHandler and is not rethrown, so the caller carries on as if the
+        ' Any failure goes to ErrorHandler and is not rethrown; bUlozeno records whether the
         ' update ran.
+        bUlozeno = False
         Try
             Dim cmdSql As New SqlCommand( _
                         "UPDATE REKLAMACE SET RS_Oprava_ID_Opravil=@Opravil, " & _
@@ -60,6 +62,7 @@ Public Class Res_Oprava : Inherits Ixleza.Controls.IForm
 
             cmdSql.ExecuteNonQuery()
             NETCore.Database.Close(cmdSql)
+            bUlozeno = True
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
@@ -68,6 +71,11 @@ Public Class Res_Oprava : Inherits Ixleza.Controls.IForm
 
     Private Sub BtnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         Me.Ulozit()
+        ' BtnOK's own DialogResult OK would close the dialog after a failed save.
+        If Not bUlozeno Then
+            Me.DialogResult = System.Windows.Forms.DialogResult.None
+            Exit Sub
+        End If
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
