@@ -50,7 +50,7 @@ Partial Class Res_Vraceni
         Appearance2.Image = CType(resources.GetObject("Appearance2.Image"), Object)
         Me.BtnCisOdeslani.Appearance = Appearance2
         Me.BtnCisOdeslani.ForeColor = System.Drawing.Color.Black
-        Me.BtnCisOdeslani.Location = New System.Drawing.Point(439, 23)
+        Me.BtnCisOdeslani.Location = New System.Drawing.Point(389, 56)
         Me.BtnCisOdeslani.Name = "BtnCisOdeslani"
         Me.BtnCisOdeslani.ShowOutline = False
         Me.BtnCisOdeslani.Size = New System.Drawing.Size(21, 19)
