@@ -26,7 +26,7 @@ Public Class Res_Vraceni
     End Sub
     Public Sub Ulozit()
         Dim sSql As String = "UPDATE REKLAMACE SET RS_DT_Odeslani=" & Core.NETCore.Database.cSQLDat(DT_Odeslani.Value) & ", " & _
-                             "RS_ID_Doprava=" & CboZpusobOdeslani.SelectedItem.DataValue & " " & _
+                             "RS_ID_Doprava=" & If(CboZpusobOdeslani.SelectedItem Is Nothing, "NULL", CStr(CboZpusobOdeslani.SelectedItem.DataValue)) & " " & _
                              "where ID=" & iID
         Dim cmd As New System.Data.SqlClient.SqlCommand(sSql, Core.NETCore.Database.Connection)
         cmd.ExecuteNonQuery()
