@@ -1,6 +1,7 @@
 Public Class Res_Vymena
 
     Dim iID As Integer = -1
+    Dim bUlozeno As Boolean = False
 
     Public Sub New(ByVal ID As Integer)
         InitializeComponent()
@@ -25,12 +26,14 @@ Public Class Res_Vymena
     End Sub
 
     Public Sub Ulozit()
+        bUlozeno = False
         Try
             Dim command As New SqlClient.SqlCommand("UPDATE REKLAMACE SET " & "RS_DT_Odeslani=" & Core.NETCore.Database.cSQLDat(DT_Odeslani.Value) & ", " & "RS_ID_Doprava=@RS_ID_Doprava " & "where ID = @ID", Core.NETCore.Database.Connection)
             command.Parameters.AddWithValue("@RS_ID_Doprava", CboZpusobOdeslani.SelectedItem.DataValue)
             command.Parameters.AddWithValue("@ID", iID)
             command.ExecuteNonQuery()
             Core.NETCore.Database.Close(command)
+            bUlozeno = True
 
         Catch ex As Exception
             Call Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
@@ -39,7 +42,11 @@ Public Class Res_Vymena
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         Ulozit()
-        ' Ulozit handles its own exceptions, so the dialog closes with OK either way.
+        ' Ulozit handles its own exceptions, so the dialog closes with OK only after a successful save.
+        If Not bUlozeno Then
+            Me.DialogResult = DialogResult.None
+            Exit Sub
+        End If
         Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
@@ -49,7 +56,7 @@ Public Class Res_Vymena
     End Sub
 
     Private Sub BtnCisOdeslani_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCisOdeslani.Click
-        Dim nR As Core.CoreOld.structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(10, CInt(Val(CboZpusobOdeslani.SelectedItem.DataValue)), Nothing, "")
+        Dim nR As Core.CoreOld.structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(10, If(CboZpusobOdeslani.SelectedItem Is Nothing, 0, CInt(Val(CboZpusobOdeslani.SelectedItem.DataValue))), Nothing, "")
         ' A cn_ID of -1 means no entry came back from the code-list dialog, so the current
         ' selection stays.
         If nR.cn_ID <> -1 Then
