@@ -215,7 +215,7 @@ Public Class Synaptic_Reklamace_Seznam
                     "           (SELECT Count(ID) as PocetPoznamek, ID_Doklad,ID_Typ  FROM  POZNAMKY with (nolock) WHERE ID_Typ=" & 350 & " GROUP BY ID_Doklad,ID_Typ)  " & _
                     "           NOTES ON REKLAMACE.ID = NOTES.ID_Doklad " & _
                     "            LEFT JOIN " & _
-                    "           (SELECT Count(ID) as PocetPriloh, AttachDocID, AttachDocType FROM FILES with (nolock) WHERE AttachDocType=" & 350 & " AND isnull(deleted,0)=0 GROUP BY AttachDocID, AttachDocType,Deleted ) " & _
+                    "           (SELECT Count(ID) as PocetPriloh, AttachDocID, AttachDocType FROM FILES with (nolock) WHERE AttachDocType=" & 350 & " AND isnull(deleted,0)=0 GROUP BY AttachDocID, AttachDocType ) " & _
                     "           FILES  ON REKLAMACE.ID=FILES.AttachDocID " & _
                     "           LEFT JOIN " & _
                     "           DOKLADY_Polozky with (nolock) ON DOKLADY_Polozky.ID = REKLAMACE.ID_Polozka_Doklad " & _
@@ -1312,7 +1312,6 @@ Public Class Synaptic_Reklamace_Seznam
             MainForm.GetNew.RaiseProgress(Grd.Selected.Rows.Count + 3, 2, "Vytváření výdejky k dobropisu")
 
             VydejkaKMOK = -1
-            Core.NETCore.Warehouse.Vydejka.IDDoklad(VydejkaKMOK) = Doklad
 
             If Doklad > 0 Then
 
@@ -1339,6 +1338,7 @@ Public Class Synaptic_Reklamace_Seznam
                             ' both partner arguments.
                             If VydejkaKMOK = -1 Then
                                 VydejkaKMOK = Core.NETCore.Warehouse.Vydejka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, CInt(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value), CInt(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value), 102, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, False, -1, New Core.NETCore.Warehouse.Vydejka.CreateOptions())
+                                Core.NETCore.Warehouse.Vydejka.IDDoklad(VydejkaKMOK) = Doklad
 
                             End If
 
@@ -1375,6 +1375,8 @@ Public Class Synaptic_Reklamace_Seznam
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             MainForm.GetNew.RaiseProgress()
+            Me.Cursor = Cursors.Default
+            MainForm.GetNew.SetCursor(Cursors.Default)
         End Try
 
     End Sub
