@@ -359,8 +359,6 @@ Public Class Synaptic_Vracenky_Polozky
             Case "Edit"
 
                 Call Edit()
-                'Uprava kvuli zadavani drzici vraceni
-                RaiseEvent OnEdit(Grd.Rows.Count)
 
             Case "Delete"
 
