@@ -62,6 +62,8 @@ Public Class Tisk_Soupis
                 txtEmailAdress.Enabled = True
             Else
                 txtEmailAdress.Enabled = False
+                chkSendByEmail.Checked = False
+                chkSendByEmail.Enabled = False
             End If
 
 
