@@ -19,8 +19,8 @@ Partial Public Class Translator
     ''' Walks the container recursively.
     ''' </summary>
     Public Shared Sub TranslateContainer(ByVal container As Control)
-        Try
-            For Each ctrl As Control In container.Controls
+        For Each ctrl As Control In container.Controls
+            Try
 
                 If TypeOf ctrl Is ILabel Then
 
@@ -33,7 +33,7 @@ Partial Public Class Translator
                 End If
 
                 If Not ctrl.Tag Is Nothing Then
-                    If ctrl.Tag.Contains("<LS:") Then
+                    If TypeOf ctrl.Tag Is String AndAlso CStr(ctrl.Tag).Contains("<LS:") Then
 
                         ' The whole Tag is passed as the key, including the "<LS:" marker, not
                         ' only the text after it.
@@ -48,9 +48,10 @@ Partial Public Class Translator
                         TranslateContainer(ctrl)
                     End If
                 End If
-            Next
-        Catch ex As Exception
-        End Try
+            Catch ex As Exception
+                System.Diagnostics.Debug.WriteLine(ex)
+            End Try
+        Next
     End Sub
 
     Public Shared Sub TranslateContainer(toolbar As IToolbar)
