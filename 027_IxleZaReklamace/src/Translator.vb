@@ -1190,9 +1190,9 @@ Partial Public Class Translator
                     ' 528 and 529 read as one sentence around a complaint identifier: the Czech
                     ' 528 ends in a space and the Czech 529 starts with one. Trimming either
                     ' literal runs the words together.
-                    Return New String() {"Reklamace ", "Reklamacja", "", "", "", "", "", ""}(Ixleza.Controls.TSaver.ActiveLanguage)
+                    Return New String() {"Reklamace ", "Reklamacja ", "", "", "", "", "", ""}(Ixleza.Controls.TSaver.ActiveLanguage)
                 Case 529
-                    Return New String() {" je již součástí jiného dobropisu. Do tohoto dobropisu nebude přidána.", "jest już częścią innej korekty. Do tej korekty nie zostanie dodana.", "", "", "", "", "", ""}(Ixleza.Controls.TSaver.ActiveLanguage)
+                    Return New String() {" je již součástí jiného dobropisu. Do tohoto dobropisu nebude přidána.", " jest już częścią innej korekty. Do tej korekty nie zostanie dodana.", "", "", "", "", "", ""}(Ixleza.Controls.TSaver.ActiveLanguage)
                 Case 530
                     ' 530 ends in ": " in Czech so that a detail can follow on the same line. 540
                     ' and 546 end the same way.
@@ -1225,9 +1225,9 @@ Partial Public Class Translator
                     Return New String() {"Není vybrán žádný zpětný list, pro kteroý lze vystavit dobropis.", "Nie wybrano dokumentu zwrotu dla którego należy wystawić korektę", "", "", "", "", "", ""}(Ixleza.Controls.TSaver.ActiveLanguage)
                 Case 544
                     ' 544 and 545 repeat 528 and 529, spaces included, under separate IDs.
-                    Return New String() {"Reklamace ", "Reklamacja", "", "", "", "", "", ""}(Ixleza.Controls.TSaver.ActiveLanguage)
+                    Return New String() {"Reklamace ", "Reklamacja ", "", "", "", "", "", ""}(Ixleza.Controls.TSaver.ActiveLanguage)
                 Case 545
-                    Return New String() {" je již součástí jiného dobropisu. Do tohoto dobropisu nebude přidána.", "jest już częścią innej korekty. Do tej korekty nie zostanie dodana", "", "", "", "", "", ""}(Ixleza.Controls.TSaver.ActiveLanguage)
+                    Return New String() {" je již součástí jiného dobropisu. Do tohoto dobropisu nebude přidána.", " jest już częścią innej korekty. Do tej korekty nie zostanie dodana", "", "", "", "", "", ""}(Ixleza.Controls.TSaver.ActiveLanguage)
                 Case 546
                     Return New String() {"Chyba při aktualizaci dobropisu ve zpětném listu : ", "Bład przy aktualizacji kkorekty w dokumencie zwrotu", "", "", "", "", "", ""}(Ixleza.Controls.TSaver.ActiveLanguage)
                 Case 547
