@@ -625,6 +625,7 @@ Public Class ctlVratky
             Case "Seting"
                 Dim prid As New Prideleni_ZL
                 prid.ShowDialog()
+                prid.Dispose()
 
             Case "Export"
                 ' Export runs only when OveritOpravneni(183) returns True.
@@ -686,6 +687,7 @@ Public Class ctlVratky
                 ' tool.
                 Dim tsoup = New Tisk_Soupis(Grd.SelectedIDs("DocGroup")(0))
                 tsoup.ShowDialog()
+                tsoup.Dispose()
             Case "AktualizovatDokladyDodavatele"
                 ' Only supervisors may run this. It recomputes the purchase document numbers
                 ' and dates on the list lines of the selected items.
@@ -864,10 +866,11 @@ Public Class ctlVratky
             If ShowPrintDialog Then
                 Dim tsoup As New Tisk_Soupis(IDSoupis)
                 tsoup.ShowDialog()
+                tsoup.Dispose()
             End If
 
         Catch ex As Exception
-
+            Throw
         Finally
             Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress()
         End Try
@@ -887,6 +890,7 @@ Public Class ctlVratky
                                     "'" & Core.NETCore.Database.CorrectSQLString(DokladDodavatele, 100) & "'  ) "
             cmd.ExecuteNonQuery()
         Catch
+            Throw
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
@@ -1032,6 +1036,7 @@ Public Class ctlVratky
         Finally
             Core.NETCore.Database.Close(cmd)
             MainForm.GetNew.RaiseProgress()
+            Nastaveni.Dispose()
         End Try
 
     End Function
@@ -1064,6 +1069,7 @@ Public Class ctlVratky
         Finally
             Core.NETCore.Database.Close(cmd)
             MainForm.GetNew.RaiseProgress()
+            Nastaveni.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -1105,6 +1111,7 @@ Public Class ctlVratky
         Finally
             Core.NETCore.Database.Close(cmd)
             MainForm.GetNew.RaiseProgress()
+            Nastaveni.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -1134,6 +1141,7 @@ Public Class ctlVratky
         Finally
             Core.NETCore.Database.Close(cmd)
             MainForm.GetNew.RaiseProgress()
+            Nastaveni.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -1164,6 +1172,7 @@ Public Class ctlVratky
         Finally
             Core.NETCore.Database.Close(cmd)
             MainForm.GetNew.RaiseProgress()
+            Nastaveni.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -1194,6 +1203,7 @@ Public Class ctlVratky
         Finally
             Core.NETCore.Database.Close(cmd)
             MainForm.GetNew.RaiseProgress()
+            Nastaveni.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -1376,7 +1386,7 @@ Public Class ctlVratky
                 Dim iIDDobropisTemp As Integer = iIDTemp
                 Dim iIDRSPolozkaTemp As Integer = slIDDokladyVydejky(iIDTemp)
                 Dim iIDVydejkaTemp As Integer = Doklady.Vydane.Polozka.IDDokladSkladovy(iIDDobropisTemp)
-                Polozka.IDVydejka(iIDRSPolozkaTemp) = iIDDobropisTemp
+                Polozka.IDVydejka(iIDRSPolozkaTemp) = iIDVydejkaTemp
             Next
             ' Opens the finished credit note.
             Doklady.UniversalController.Open(iIDDobropis)
