@@ -111,7 +111,7 @@ Public Class AccountingResultEconomic
         Me.BG.RunWorkerAsync()
     End Sub
 
-    Private WithEvents BG As New ComponentModel.BackgroundWorker
+    Private WithEvents BG As New ComponentModel.BackgroundWorker With {.WorkerReportsProgress = True}
     Private Sub BG_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BG.DoWork
         Me.GenerateReport()
     End Sub
@@ -196,8 +196,8 @@ Public Class AccountingResultEconomic
 
                 Case AccountingResults.AccountingResultRange.Month
                     'Obdobi
-                    cmd.CommandText &= "" & vbTab & vbTab & "Obdobi_Rok=" & Me.iMonth & ", " & _
-                                        vbTab & vbTab & "Obdobi_Mesic=" & Me.iYear & ", " & _
+                    cmd.CommandText &= "" & vbTab & vbTab & "Obdobi_Rok=" & Me.iYear & ", " & _
+                                        vbTab & vbTab & "Obdobi_Mesic=" & Me.iMonth & ", " & _
                                         vbTab & vbTab & "ID_Typ=2, " & _
                                         vbTab & vbTab & "Datum_Vysledovka=" & Database.cSQLDat(DateSerial(Me.iYear, Me.iMonth, Date.DaysInMonth(Me.iYear, Me.iMonth))) & ", "
                 Case AccountingResults.AccountingResultRange.DateRange
