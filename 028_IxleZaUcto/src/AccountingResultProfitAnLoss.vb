@@ -41,6 +41,7 @@ Public Class AccountingResultProfitAnLoss
     ''' </summary>
     Public Sub New()
         iID = Core.NETCore.Database.NewID("UCTO_VYKAZ_Rozvaha")
+        BG.WorkerReportsProgress = True
     End Sub
 
     ''' <summary>
