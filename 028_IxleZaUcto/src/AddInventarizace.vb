@@ -106,13 +106,13 @@ Public Class AddInventarizace
     Private Sub Generate()
         Dim cmd As New SqlClient.SqlCommand
         cmd.Connection = Core.NETCore.Database.Connection
-        cmd.CommandTimeout = 10 * 60 * 1000
+        cmd.CommandTimeout = 10 * 60
         Try
             ' UPDATE changes nothing if no UCTO_Inventarizace row has this ID.
             cmd.CommandText =
              "   UPDATE		UCTO_Inventarizace  " &
              "SET		Datum=" & Core.NETCore.Database.cSQLDat(DT_Datum.Value) & ", " &
-             "			Datum_Inventarizace=" & Core.NETCore.Database.cSQLDat(DateSerial(iRok, 12, 31)) & ", " &
+             "			Datum_Inventarizace=" & Core.NETCore.Database.cSQLDat(DateSerial(CInt(cboRok.SelectedItem.DataValue), 12, 31)) & ", " &
              "			Datum_Zahajeni=" & Core.NETCore.Database.cSQLDat(DT_Zahajeni.Value) & ", " &
              "			Datum_Ukonceni=" & Core.NETCore.Database.cSQLDat(DT_Ukonceni.Value) & ", " &
              "			Osoba_Provedl='" & Core.NETCore.Database.CorrectSQLString(TxtProvedl.Text, 100) & "', " &
@@ -123,18 +123,17 @@ Public Class AddInventarizace
 
             cmd.ExecuteNonQuery()
 
-            ' Empties the whole items table, not only the rows for iID, so after the insert it
-            ' holds just this run.
-            cmd.CommandText = "TRUNCATE TABLE UCTO_Inventarizace_Polozky "
+            ' Empties only the items for iID, so after the insert they hold just this run.
+            cmd.CommandText = "DELETE FROM UCTO_Inventarizace_Polozky WHERE ID_Inventarizace=@ParIDInventarizace"
+            cmd.Parameters.AddWithValue("@ParIDInventarizace", iID)
             cmd.ExecuteNonQuery()
 
-            ' Parameters are added only now. The UPDATE and TRUNCATE above use the same command
+            ' The other parameters are added only now. The UPDATE above uses the same command
             ' without them.
             cmd.Parameters.AddWithValue("@ParRok", cboRok.SelectedItem.DataValue)
             ' @Ucet is nvarchar(6), so the display text "000123 - Name" is cut to "000123". This
             ' relies on the display text starting with the six-digit number built in NacistUcty.
             cmd.Parameters.AddWithValue("@ParUcet", cboUcet.SelectedItem.DisplayText)
-            cmd.Parameters.AddWithValue("@ParIDInventarizace", iID)
             cmd.Parameters.AddWithValue("@ParIDStredisko", cboStredisko.SelectedItem.DataValue)
             ' Builds one row per document of the year whose debit minus credit on the account
             ' exceeds 0.01 in absolute value. The document list is every ID_Doklad with any
@@ -224,6 +223,7 @@ Public Class AddInventarizace
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Exit Sub
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
