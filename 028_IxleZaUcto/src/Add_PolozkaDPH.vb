@@ -23,14 +23,14 @@ Public Class Add_PolozkaDPH
 
                 ' Appending "" turns a database null into an empty string, so Val returns 0.
                 Core.NETCore.Accounting.VAT.UI.Seznam_DPHSazby2(CboSazba, Val(rst.Fields("Sazba").Value & ""))
+                ' LoadRadkyPriznani reads this to preselect the line whenever the VAT
+                ' classification changes.
+                RadekPriznani = Val(rst.Fields("ID_Radek").Value & "")
                 Core.NETCore.Accounting.VAT.UI.Seznam_CleneniDPH(cboCleneni, Val(rst.Fields("ID_Sazba").Value & ""))
 
                 nmZaklad.Text = Core.NETCore.Database.cSysnum(rst.Fields("Zaklad").Value & "")
                 nmDan.Text = Core.NETCore.Database.cSysnum(rst.Fields("Dan").Value & "")
                 DT_Operace.Value = rst.Fields("Datum").Value
-                ' LoadRadkyPriznani reads this to preselect the line whenever the VAT
-                ' classification changes.
-                RadekPriznani = Val(rst.Fields("ID_Radek").Value & "")
                 AX_Doklad1.IDDoklad = Val(rst.Fields("ID_Doklad").Value & "")
 
                 ' In add mode the loaded values are kept, but the operation date is reset to the
@@ -56,6 +56,7 @@ Public Class Add_PolozkaDPH
         rst.Open("SELECT * FROM UCTO_DPH where ID=" & iID, Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
         ' If no row has this ID, nothing is written, but the dialog still closes with OK.
+        Try
         If rst.EOF = False Then
             rst.Fields("Sazba").Value = CboSazba.SelectedItem.DataValue
             rst.Fields("ID_Sazba").Value = cboCleneni.SelectedItem.DataValue
@@ -68,9 +69,11 @@ Public Class Add_PolozkaDPH
             If AddNewMode = True Then rst.Fields("ID_Zadani").Value = 2
             rst.Update()
         End If
-
-        rst.Close()
-        rst = Nothing
+        Finally
+            If rst.EOF = False AndAlso rst.EditMode <> ADODB.EditModeEnum.adEditNone Then rst.CancelUpdate()
+            rst.Close()
+            rst = Nothing
+        End Try
     End Sub
 
     Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles BtnOK.Click
