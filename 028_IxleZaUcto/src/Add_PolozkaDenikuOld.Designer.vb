@@ -352,6 +352,8 @@ Partial Class Add_PolozkaDenikuOld
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.BackColor = System.Drawing.Color.WhiteSmoke
         Me.ClientSize = New System.Drawing.Size(638, 419)
+        Me.Controls.Add(Me.BtnCancel)
+        Me.Controls.Add(Me.BtnOK)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.ICaptionEditForm1)
         Me.Controls.Add(Me.IxlezaInfoPanel1)
