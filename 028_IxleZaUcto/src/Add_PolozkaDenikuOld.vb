@@ -62,6 +62,7 @@ Public Class Add_PolozkaDenikuOld
 
     Private Sub Ulozit()
         Dim rs As New ADODB.Recordset
+        Try
         rs.Open("SELECT * FROM UCTO_Denik where ID=" & iID, CurrentConnection.mdCurrent.ADO, 2, 3)
         ' If the row no longer exists, nothing is saved and no message is shown.
         If rs.EOF = False Then
@@ -81,8 +82,13 @@ Public Class Add_PolozkaDenikuOld
             rs.Update()
 
         End If
-        rs.Close()
-        rs = Nothing
+        Finally
+            If rs.State <> ADODB.ObjectStateEnum.adStateClosed Then
+                If rs.EditMode <> ADODB.EditModeEnum.adEditNone Then rs.CancelUpdate()
+                rs.Close()
+            End If
+            rs = Nothing
+        End Try
     End Sub
 
 #End Region
@@ -185,7 +191,12 @@ Public Class Add_PolozkaDenikuOld
         Select Case Me.DialogResult
             Case DialogResult.OK
                 If ValidateForm() = True Then
-                    Ulozit()
+                    Try
+                        Ulozit()
+                    Catch ex As Exception
+                        Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+                        e.Cancel = True
+                    End Try
                 Else
                     e.Cancel = True
                 End If
