@@ -220,9 +220,10 @@ Public Class Add_Rozvaha
             CM.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Throw
         Finally
             ' Runs on success and failure alike, so the progress window is always hidden. Errors
-            ' are handled here and do not reach ValidateForm.
+            ' are reported here and then passed on to ValidateForm.
             Core.NETCore.Database.Close(CM)
             Core.NETCore.UserInterface.UI.TaskHide()
         End Try
@@ -236,6 +237,7 @@ Public Class Add_Rozvaha
             CM.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Throw
         Finally
             Core.NETCore.Database.Close(CM)
             Core.NETCore.UserInterface.UI.TaskHide()
@@ -253,6 +255,7 @@ Public Class Add_Rozvaha
             CM.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Throw
         Finally
             Core.NETCore.Database.Close(CM)
             Core.NETCore.UserInterface.UI.TaskHide()
