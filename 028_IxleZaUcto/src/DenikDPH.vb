@@ -410,7 +410,9 @@ Public Class DenikDPH
 
             Case "PrvDoklad"
                 ' Opens the source document of the first selected row by its ID_Doklad.
-                Call Core.NETCore.Doklady.UniversalController.Open(Me.GrdItems.Selected.Rows(0).Cells("ID_Doklad").Value)
+                If Me.GrdItems.Selected.Rows.Count > 0 Then
+                    Call Core.NETCore.Doklady.UniversalController.Open(Me.GrdItems.Selected.Rows(0).Cells("ID_Doklad").Value)
+                End If
 
                 'Tisky 
             Case "Tisk"
@@ -440,6 +442,7 @@ Public Class DenikDPH
         If frmR.ShowDialog = DialogResult.OK Then
             Call Nacist()
         End If
+        frmR.Dispose()
 
     End Sub
 
@@ -449,6 +452,7 @@ Public Class DenikDPH
         If frmR.ShowDialog = DialogResult.OK Then
             Call Nacist()
         End If
+        frmR.Dispose()
     End Sub
 
     Private Sub Delete()
