@@ -116,10 +116,10 @@ Public Class DenikUcetnichOperaci
             "			UCTO_Denik.Datum, " & _
             "			UCTO_Denik.UCT_MD_Raw as UCT_MD , " & _
             "			UCTO_PredkontaceMD.Nazev as NazevMD , " & _
-            "			CASE WHEN len('" & SkupinaSql & "') > 0 THEN CASE WHEN UCTO_Denik.UCT_MD_Raw Like '" & SkupinaSql & "' THEN UCTO_Denik.UCT_MD_Castka ELSE NULL END ELSE UCTO_Denik.UCT_MD_Castka END as UCT_MD_Castka  , " & _
+            "			CASE WHEN len('" & SkupinaSql & "') > 0 THEN CASE WHEN UCTO_Denik.UCT_MD_Raw Like '" & SkupinaSql & "%' THEN UCTO_Denik.UCT_MD_Castka ELSE NULL END ELSE UCTO_Denik.UCT_MD_Castka END as UCT_MD_Castka  , " & _
             "			UCTO_Denik.UCT_DL_Raw as UCT_DL , " & _
             "			UCTO_PredkontaceDL.Nazev as NazevDL,  " & _
-            "			CASE WHEN len('" & SkupinaSql & "') > 0 THEN CASE WHEN UCTO_Denik.UCT_DL_Raw Like '" & SkupinaSql & "' THEN UCTO_Denik.UCT_DL_Castka ELSE NULL END ELSE UCTO_Denik.UCT_DL_Castka END as UCT_DL_Castka  , " & _
+            "			CASE WHEN len('" & SkupinaSql & "') > 0 THEN CASE WHEN UCTO_Denik.UCT_DL_Raw Like '" & SkupinaSql & "%' THEN UCTO_Denik.UCT_DL_Castka ELSE NULL END ELSE UCTO_Denik.UCT_DL_Castka END as UCT_DL_Castka  , " & _
             "			CASE WHEN ID_TypOperace>0 THEN UCTO_Denik_CIS_TypyOperaci.Nazev ELSE UCTO_Denik_CIS_TypyPolozek.Nazev END as TypVazby , " & _
             "			CASE WHEN UCTO_Denik.ID_Typ=" & 6 & " THEN isnull(DOKLADY_CIS_DruhPohybu.Nazev,'') ELSE  isnull(DOKLADY_CIS_Typy.Nazev,'') END as Vazba_Typ , " & _
             "			CASE WHEN UCTO_Denik.ID_Typ=" & 6 & " THEN '' ELSE  isnull(DOKLADY_CIS_Druhy.Nazev,'') END as Vazba_Druh , " & _
@@ -559,7 +559,9 @@ Public Class DenikUcetnichOperaci
             Case "PrvDoklad"
                 ' Opens the document of the first selected row only, so at least one row must be
                 ' selected.
-                Core.NETCore.Doklady.UniversalController.Open(Grd.Selected.Rows(0).Cells("ID_Doklad").Value)
+                If Grd.Selected.Rows.Count > 0 Then
+                    Core.NETCore.Doklady.UniversalController.Open(Grd.Selected.Rows(0).Cells("ID_Doklad").Value)
+                End If
             Case "Tisk"
 
         End Select
