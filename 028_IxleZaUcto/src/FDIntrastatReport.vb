@@ -53,6 +53,8 @@ Public Class FDIntrastatReport
         Dim DR As SqlClient.SqlDataReader = Nothing
         CMD.Connection = Core.NETCore.Database.Connection
 
+        Dim fs1 As IO.StreamWriter = Nothing
+
         Try
             Dim sSouborCSV As String = ""
             Dim SFD As SaveFileDialog
@@ -68,7 +70,7 @@ Public Class FDIntrastatReport
             End If
 
             ' False overwrites an existing file instead of appending.
-            Dim fs1 As New IO.StreamWriter(sSouborCSV, False, System.Text.Encoding.UTF8)
+            fs1 = New IO.StreamWriter(sSouborCSV, False, System.Text.Encoding.UTF8)
 
             ' Items are grouped by every descriptive column and their weight, quantity and value
             ' summed. A summed weight above 1 is rounded to a whole number (12.6 becomes 13) and a
@@ -138,7 +140,7 @@ Public Class FDIntrastatReport
                 sTmp = sTmp & Trim(DR("RowType") & "") & ";" 'RowType
                 sTmp = sTmp & Trim(DR("CloNo") & "") & ";" 'CloNo
                 ' A statistical symbol below 1 is written as an empty field.
-                sTmp = sTmp & IIf(Val(DR("StatSymbol")) < 1, "", Trim(DR("StatSymbol") & "")) & ";" 'StatSymbol
+                sTmp = sTmp & IIf(Val(DR("StatSymbol") & "") < 1, "", Trim(DR("StatSymbol") & "")) & ";" 'StatSymbol
                 sTmp = sTmp & Trim(DR("ProductName") & "") & ";" 'ProductName
                 ' The comma is replaced so the decimal separator is always a dot whatever the
                 ' culture; 12,500 becomes 12.500.
@@ -173,6 +175,7 @@ Public Class FDIntrastatReport
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
         Finally
+            If fs1 IsNot Nothing Then fs1.Dispose()
             Core.NETCore.Database.Close(DR, CMD)
         End Try
 
