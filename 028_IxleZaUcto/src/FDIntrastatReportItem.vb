@@ -15,9 +15,9 @@ Public Class FDIntrastatReportItem
         Me.iIDReport = IDReport
         Me.iSmer = Smer
         Nacist()
-        ' This runs after Nacist, so in Edit mode the loaded row type, quantity, value and weight
+        ' This runs after Nacist, so outside Edit mode the loaded row type, quantity, value and weight
         ' are replaced by "ST" and zeros.
-        If Me.OpenMode = Ixleza.Controls.Enums.OpenModeList.Edit Then
+        If Me.OpenMode <> Ixleza.Controls.Enums.OpenModeList.Edit Then
             Me.txtTypZaznamu.Text = "ST"
             Me.nmHodnota.Value = 0
             Me.nmVaha.Value = 0
