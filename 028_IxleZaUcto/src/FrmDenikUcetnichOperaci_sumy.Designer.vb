@@ -42,7 +42,7 @@ Partial Class FrmDenikUcetnichOperaci_sumy
         Me.IxlezaCaption1.DateTo = New Date(2013, 3, 20, 10, 9, 31, 383)
         Me.IxlezaCaption1.DateToChecked = False
         Me.IxlezaCaption1.DefaultSearchMode = Core.Enums.MetodaHledani.Zacina
-        Me.IxlezaCaption1.Description = "Detailní přehled položek na účtech."
+        Me.IxlezaCaption1.Description = "Sumární přehled položek na účtech."
         Me.IxlezaCaption1.Dock = System.Windows.Forms.DockStyle.Top
         Me.IxlezaCaption1.Image = My.Resources.Resources.Book_Dictionary1
         Me.IxlezaCaption1.Location = New System.Drawing.Point(0, 0)
