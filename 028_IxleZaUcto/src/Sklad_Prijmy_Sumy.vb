@@ -13,9 +13,9 @@ Imports Ixleza.Controls
 Public Class Sklad_Prijmy_Sumy
 
     ''' <summary>
-    ''' Sets the default filter to one month back through now. DateSerial normalises out-of-range
-    ''' parts: in January, Month - 1 = 0 becomes December of the previous year, and on 31 March,
-    ''' DateSerial(y, 2, 31) rolls forward into early March.
+    ''' Sets the default filter to one month back through now. AddMonths keeps the day within the
+    ''' target month: in January the start falls in December of the previous year, and on 31 March
+    ''' it becomes the last day of February.
     ''' </summary>
     Public Sub New()
         MyBase.New()
@@ -24,7 +24,7 @@ Public Class Sklad_Prijmy_Sumy
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
-        AxFindBar1.FilterDateFrom = DateSerial(Now.Year, Now.Month - 1, Now.Day)
+        AxFindBar1.FilterDateFrom = Now.Date.AddMonths(-1)
         AxFindBar1.FilterDateTo = Now
 
         ' inicializace vyhledavaciho panelu
@@ -273,11 +273,12 @@ Public Class Sklad_Prijmy_Sumy
             row = CType(El.GetAncestor(GetType(Infragistics.Win.UltraWinGrid.RowUIElement)), Infragistics.Win.UltraWinGrid.RowUIElement)
             If row Is Nothing Then Exit Sub
         End If
-        ' Errors from opening a receipt by double-click are swallowed here. The toolbar path calls
+        ' Errors from opening a receipt by double-click are reported here. The toolbar path calls
         ' Edit with no catch.
         Try
             Edit()
-        Catch
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, MethodInfo.GetCurrentMethod())
         End Try
     End Sub
 #End Region
