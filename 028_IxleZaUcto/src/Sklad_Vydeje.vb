@@ -29,7 +29,7 @@ Public Class Sklad_Vydeje
              "DOKLADY_Prijemky.Cislo, " &
             "DOKLADY_Prijemky.Datum, " &
             "DOKLADY_CIS_Druh_Vydeje.Nazev as DruhPrijmu , " &
-           "isnull(std_Kontakty.Nazev_Firmy,0) + isnull(DOKLADY_Prijemky.Dodavatel_Text,'') AS Dodavatel, " &
+           "isnull(std_Kontakty.Nazev_Firmy,'') + isnull(DOKLADY_Prijemky.Dodavatel_Text,'') AS Dodavatel, " &
             "'(' + PROVOZOVNY_CIS_Sklady.Number + ')' + ' ' + PROVOZOVNY_CIS_Sklady.Name AS Sklad, " &
             "'(' + PROVOZOVNY_CIS_Strediska.Number + ')' + ' ' + PROVOZOVNY_CIS_Strediska.Nazev AS Stredisko, " &
             "DOKLADY_Polozky.Mnozstvi_Vydej as Mnozstvi , " &
