@@ -307,11 +307,11 @@ Public Class Sklad_Vydeje_Sumy
         Try
 
             ' The ID is the document header ID, not the item ID, so any item row opens its whole
-            ' document. With no row selected, Rows(0) throws and the catch ends the call without a
-            ' message.
+            ' document. With no row selected, Rows(0) throws and the catch reports the error.
             Warehouse.Vydejka.GetNew.Open(CInt(Grd.Selected.Rows(0).Cells("ID").Value))
 
         Catch Ex As Exception
+            UI.ErrorHandler.HandleErr(Ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
