@@ -17,6 +17,11 @@ Public Class Tisk_DPH_DanoveDoklady
     Private iID As Int32 = -1
 
     ''' <summary>
+    ''' True when the last save of the report rows completed.
+    ''' </summary>
+    Private bUlozeno As Boolean = False
+
+    ''' <summary>
     ''' Each form instance gets its own ID, so separate windows never overwrite each other's report
     ''' rows.
     ''' </summary>
@@ -70,6 +75,7 @@ Public Class Tisk_DPH_DanoveDoklady
         Dim SQL As New SqlClient.SqlCommand
 
         SQL.Connection = NETCore.Database.Connection
+        bUlozeno = False
 
         Try
             'delete
@@ -163,11 +169,12 @@ Public Class Tisk_DPH_DanoveDoklady
             SQL.Parameters.AddWithValue("@HlavniCinnost", CboOkec.Text)
 
             SQL.ExecuteNonQuery()
+            bUlozeno = True
 
         Catch ex As Exception
 
-            ' The error is reported here and not rethrown, so Print and BtnNahled_Click go on to
-            ' print even when saving failed.
+            ' The error is reported here and not rethrown. Print and BtnNahled_Click check
+            ' bUlozeno and do not print when saving failed.
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
 
         Finally
@@ -238,6 +245,7 @@ Public Class Tisk_DPH_DanoveDoklady
 
     Public Sub Print()
         Ulozit()
+        If Not bUlozeno Then Exit Sub
         ' Saving first makes the report read the rows just written for iID.
         Printing.Print.Print(CboDokument.SelectedItem.DataValue, "", iID, "", "", "", "", CurrentConnection.mdCurrent.User.UserName, CboTiskarna.SelectedItem.DataValue, nm_Kopie.Value, "", "", Core.Enums.PrinterUseTCPServer.Default)
 
@@ -249,6 +257,7 @@ Public Class Tisk_DPH_DanoveDoklady
 
     Private Sub BtnNahled_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnNahled.Click
         Ulozit()
+        If Not bUlozeno Then Exit Sub
         Try
             ' Preview is given the printer's display text, while Print passes its DataValue.
             Printing.Print.NahledTisk(CboDokument.SelectedItem.DataValue, iID, "", "", "", "", CboTiskarna.SelectedItem.DisplayText, QryType.Nahled, "")
