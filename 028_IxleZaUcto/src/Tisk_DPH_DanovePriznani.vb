@@ -8,6 +8,7 @@ Public Class Tisk_DPH_DanovePriznani
     ''' ID per form instance.
     ''' </summary>
     Private iID As Integer = -1
+    Private bUlozeno As Boolean = False
 
 
 
@@ -48,10 +49,12 @@ Public Class Tisk_DPH_DanovePriznani
     End Sub
 
     Private Sub Ulozit()
+        Dim rs As ADODB.Recordset = Nothing
+        bUlozeno = False
         Try
 
 
-            Dim rs As New ADODB.Recordset
+            rs = New ADODB.Recordset
 
 
             ' Clears this return's items before the procedure runs, so preview followed by print
@@ -81,7 +84,7 @@ Public Class Tisk_DPH_DanovePriznani
                     rs.Fields("Obdobi_Ctvrtleti").Value = CboCtvrtleti.SelectedItem.DataValue
                     ' Clears the month so a row saved earlier as monthly does not keep a stale
                     ' month.
-                    rs.Fields("Obdobi_Mesic").Value = Nothing
+                    rs.Fields("Obdobi_Mesic").Value = DBNull.Value
                 ElseIf OptMesic.Checked = True Then
                     rs.Fields("Obdobi_Rok").Value = CboRok_Mesic.SelectedItem.DataValue
                     ' Monthly returns still store a quarter, derived from the chosen month.
@@ -152,11 +155,20 @@ Public Class Tisk_DPH_DanovePriznani
 
             rs.Close()
             rs = Nothing
+            bUlozeno = True
 
         Catch
-            ' Errors are only shown, not rethrown, so preview and print continue with whatever was
-            ' saved.
+            ' Errors are only shown, not rethrown; preview and print are skipped when saving
+            ' fails.
             UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Try
+                If rs IsNot Nothing AndAlso (rs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then
+                    If rs.EditMode <> ADODB.EditModeEnum.adEditNone Then rs.CancelUpdate()
+                    rs.Close()
+                End If
+            Catch
+            End Try
+            rs = Nothing
 
         End Try
     End Sub
@@ -196,6 +208,7 @@ Public Class Tisk_DPH_DanovePriznani
     End Sub
     Public Sub Print()
         Ulozit()
+        If Not bUlozeno Then Exit Sub
         ' Saves first so the printed form reads the values currently on screen.
         Printing.Print.Print(CboDokument.SelectedItem.DataValue, "", iID, "", "", "", "", CurrentConnection.mdCurrent.User.UserName, CboTiskarna.SelectedItem.DataValue, nm_Kopie.Value, "", "", Core.Enums.PrinterUseTCPServer.UseDefault)
     End Sub
@@ -207,6 +220,7 @@ Public Class Tisk_DPH_DanovePriznani
     ''' </summary>
     Private Sub BtnNahled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNahled.Click
         Ulozit()
+        If Not bUlozeno Then Exit Sub
         Try
             ' Preview is given the printer's display text, while Print is given its DataValue.
             Printing.Print.NahledTisk(CboDokument.SelectedItem.DataValue, iID, "", "", "", "", CboTiskarna.SelectedItem.DisplayText, Printing.Enums.QryType.ID, "")
