@@ -19,8 +19,8 @@ Public Class Tisk_Denik
 
     ''' <summary>
     ''' Fills the dialog. GetDocInfo runs first because the payment type it loads decides whether a
-    ''' cash receipt is offered. An exception at any step leaves the later lists unfilled, with no
-    ''' message.
+    ''' cash receipt is offered. An exception at any step leaves the later lists unfilled; only a
+    ''' failed document load shows a message.
     ''' </summary>
     Public Sub Nacist()
 
@@ -212,9 +212,9 @@ Public Class Tisk_Denik
     ''' With no matching row, every field keeps its previous or default value.
     ''' </summary>
     Private Sub GetDocInfo()
+        Dim cRs As New Recordset
         Try
 
-            Dim cRs As New Recordset
             cRs.Open("SELECT * from DOKLADY where ID=" & Val(Me.Tag), Core.CurrentConnection.mdCurrent.ADO, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
 
             If cRs.EOF = False Then
@@ -251,6 +251,11 @@ Public Class Tisk_Denik
             cRs = Nothing
         Catch Ex As Exception
 
+            MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Throw
+
+        Finally
+            If cRs IsNot Nothing AndAlso cRs.State <> ObjectStateEnum.adStateClosed Then cRs.Close()
         End Try
     End Sub
 
