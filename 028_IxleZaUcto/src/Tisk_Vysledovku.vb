@@ -113,7 +113,7 @@ Public Class Tisk_Vysledovku
 
     Private Sub BtnNahled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNahled.Click
         Try
-            Core.Printing.Print.NahledTisk(Me.CboDokument.SelectedItem.DataValue, Val(Me.Tag), "", "", "", "", Me.CboTiskarna.SelectedItem.DisplayText, QryType.First, "Faktura : " & Me.i_DokladCislo)
+            Core.Printing.Print.NahledTisk(Me.CboDokument.SelectedItem.DataValue, Val(Me.Tag), "", "", "", "", Me.CboTiskarna.SelectedItem.DisplayText, QryType.First, "Výsledovka : " & Me.i_DokladOdberatel)
         Catch
             Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
