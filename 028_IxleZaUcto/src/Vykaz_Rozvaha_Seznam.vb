@@ -129,7 +129,8 @@ Public Class Vykaz_Rozvaha_Seznam
                 Case "Aktualizovat"
                     Nacist()
             End Select
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
     End Sub
 
