@@ -164,6 +164,7 @@ Partial Public Class Vykaz_Vysledovka
                 sTisk.Tag = iIDVykaz
                 sTisk.Nacist()
                 sTisk.ShowDialog()
+                sTisk.Dispose()
         End Select
     End Sub
     Private Sub Vykaz_Vysledovka_Seznam1_OnSelectionChange(ByVal IDVykaz As Integer) Handles Vykaz_Vysledovka_Seznam1.OnSelectionChange
