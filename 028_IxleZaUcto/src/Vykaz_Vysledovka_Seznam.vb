@@ -119,8 +119,8 @@ Public Class Vykaz_Vysledovka_Seznam
   End Sub
 
   ''' <summary>
-  ''' The empty Catch discards any exception from these handlers, including Delete, without showing
-  ''' a message.
+  ''' Any exception from these handlers, including Delete, is passed to the error handler, which
+  ''' shows a message.
   ''' </summary>
   Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
     Try
@@ -141,7 +141,8 @@ Public Class Vykaz_Vysledovka_Seznam
           Nacist()
         Case "Definice"
       End Select
-    Catch
+    Catch ex As Exception
+      Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
     End Try
   End Sub
   Private Sub Grd_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grd.DoubleClick
