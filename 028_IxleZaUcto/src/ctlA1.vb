@@ -163,9 +163,11 @@ Public Class ctlA1
             Case "Export"
                 NETCore.Exporting.DataExporter.ExportGrid(GrdA1)
             Case "Edit"
+                If GrdA1.Selected.Rows.Count = 0 Then Exit Sub
                 ' Only the first selected row is used, and the document is opened by ID_Doklad.
                 NETCore.Doklady.Vydane.Doklad.GetNew.Open(Val(GrdA1.Selected.Rows(0).Cells("ID_Doklad").Value))
             Case "Preradit"
+                If GrdA1.Selected.Rows.Count = 0 Then Exit Sub
                 RaiseEvent Prerazeni(GrdA1.Selected.Rows(0).Cells("ID_Doklad").Value, Sekce.A1)
         End Select
     End Sub
