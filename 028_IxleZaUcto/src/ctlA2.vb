@@ -62,7 +62,7 @@ Public Class ctlA2
 
         Dim cmd As New SqlClient.SqlCommand(qry, NETCore.Database.Connection)
 
-        Dim result As Boolean
+        Dim result As Boolean = True
 
         Dim rd As SqlClient.SqlDataReader = cmd.ExecuteReader
 
@@ -76,13 +76,13 @@ Public Class ctlA2
             ' With BatchSize 100, 250 documents go out as three statements of 100, 100 and 50
             ' inserts.
             If BatchSizeCurrent >= BatchSize Then
-                CommitAndClear()
+                If Not CommitAndClear() Then result = False
             End If
 
         End While
 
         ' Sends the remainder; an empty batch sends nothing.
-        CommitAndClear()
+        If Not CommitAndClear() Then result = False
 
         rd.Close()
 
