@@ -46,6 +46,7 @@ Public Class ctlA4
     ''' </summary>
     Public Function LoadItems(ByVal DateFrom As Date, ByVal DateTo As Date) As Boolean
         Dim query As String
+        Dim bOK As Boolean = True
 
         ' The threshold adds the absolute tax-inclusive amounts (SDani) at rates 10, 15 and 21
         ' only. The DPH0 join does not count towards it. For example, 6000 at 21 plus 4500 at 15
@@ -97,15 +98,16 @@ Public Class ctlA4
             ' Statements are sent in groups of BatchSize, which is 100. For example, 250 matches
             ' give two full batches, and the last 50 rows go in the CommitAndClear after the loop.
             If BatchSizeCurrent >= BatchSize Then
-                CommitAndClear()
+                If Not CommitAndClear() Then bOK = False
 
             End If
 
         End While
         ' This sends the remainder left after the last full batch. On an empty batch it only
         ' closes and clears.
-        CommitAndClear()
+        If Not CommitAndClear() Then bOK = False
         drDataReader.Close()
+        Return bOK
 
     End Function
 
