@@ -69,7 +69,7 @@ Public Class ctlA5
 
         Dim cmd1 As New SqlClient.SqlCommand
         cmd1.Connection = Core.NETCore.Database.Connection
-        Dim OK As Boolean
+        Dim OK As Boolean = True
         cmd = New SqlClient.SqlCommand(qry, Core.NETCore.Database.Connection)
         cmd.Parameters.AddWithValue("@DateFrom", DateFrom.Date)
         ' The end date is pushed to 23:59:59 so the whole last day counts. For example, DateTo
@@ -82,12 +82,12 @@ Public Class ctlA5
             ' Flushes every 100 rows. For example, 250 documents go out as 100, 100, then 50 from
             ' the final flush below.
             If BatchSizeCurrent >= BatchSize Then
-                CommitAndClear()
+                OK = CommitAndClear() And OK
             End If
         End While
         ' Sends the remainder under 100. With no matching documents the batch is empty and nothing
         ' is executed.
-        CommitAndClear()
+        OK = CommitAndClear() And OK
         dr.Close()
         Return OK
     End Function
@@ -101,7 +101,7 @@ Public Class ctlA5
                 "cast(round(Sum(Dan),2) as numeric(14,2)) as Dan " & vbLf & _
                 "from DOKLADY_DPH q " & vbLf & _
                 "join (" & vbLf & _
-                "select  " & vbLf & _
+                "select distinct " & vbLf & _
                 "d.ID," & vbLf & _
                 "d.Cislo_Dokladu" & vbLf & _
                 "from UCTO_Kontrolni_Hlaseni_Polozka kh" & vbLf & _
