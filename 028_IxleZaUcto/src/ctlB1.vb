@@ -94,6 +94,8 @@ Public Class ctlB1
         ' time still count. For example, a DateTo of 31.03 14:00 becomes 31.03 23:59:59.
         command.Parameters.AddWithValue("@DateTo", DateTo.Date.Add(New TimeSpan(23, 59, 59)))
         Dim reader As SqlClient.SqlDataReader = command.ExecuteReader
+        Dim bOK As Boolean = True
+        Try
 
         Do While reader.Read
 
@@ -105,16 +107,19 @@ Public Class ctlB1
             BatchSizeCurrent = BatchSizeCurrent + 1
 
             If BatchSizeCurrent >= BatchSize Then
-                CommitAndClear()
+                If Not CommitAndClear() Then bOK = False
             End If
 
         Loop
 
         ' Sends the remainder, which is below BatchSize. With no rows read, the batch is empty and
         ' nothing is executed.
-        CommitAndClear()
+        If Not CommitAndClear() Then bOK = False
 
-        reader.Close()
+        Finally
+            reader.Close()
+        End Try
+        Return bOK
     End Function
 
 
@@ -348,7 +353,9 @@ Public Class ctlB1
 
             Case "Edit"
                 ' Opens the document of the first selected row only.
-                Prijate.Doklad.GetNew.Open(Val(GrdB1.Selected.Rows(0).Cells("ID_Doklad").Value))
+                If GrdB1.Selected.Rows.Count > 0 Then
+                    Prijate.Doklad.GetNew.Open(Val(GrdB1.Selected.Rows(0).Cells("ID_Doklad").Value))
+                End If
 
             ' Sets IsSmazano to 1 for each selected row. Rows are only marked, not deleted, so
             ' UnDelete can bring them back with 0.
