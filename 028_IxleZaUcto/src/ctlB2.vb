@@ -80,6 +80,7 @@ Public Class ctlB2
 
         Dim cmdK As SqlCommand
         Dim DRk As SqlDataReader
+        Dim bOK As Boolean = True
 
         ' provedem aktualizaci
         Dim cmdU As New SqlCommand
@@ -98,14 +99,14 @@ Public Class ctlB2
             BatchSizeCurrent += 1
             ' With BatchSize 100, 250 documents go out as batches of 100, 100 and 50.
             If BatchSizeCurrent >= BatchSize Then
-                CommitAndClear()
+                If Not CommitAndClear() Then bOK = False
             End If
         End While
         ' Sends the last partial batch; with no rows the batch is empty and nothing runs.
-        CommitAndClear()
+        If Not CommitAndClear() Then bOK = False
         ' uzavřu readera  
         DRk.Close()
-        Return Nothing
+        Return bOK
     End Function
 
     ''' <summary>
@@ -326,9 +327,10 @@ Public Class ctlB2
                 Core.NETCore.Exporting.DataExporter.ExportGrid(GrdB2)
 
             Case "Edit"
-                ' Opens only the first selected row; with nothing selected, Rows(0) raises an
-                ' error.
-                Core.NETCore.Doklady.Prijate.Doklad.GetNew.Open(CInt(Val(GrdB2.Selected.Rows(0).Cells("ID_Doklad").Value)))
+                ' Opens only the first selected row; with nothing selected, nothing is opened.
+                If GrdB2.Selected.Rows.Count > 0 Then
+                    Core.NETCore.Doklady.Prijate.Doklad.GetNew.Open(CInt(Val(GrdB2.Selected.Rows(0).Cells("ID_Doklad").Value)))
+                End If
 
             Case "setPomer"
                 Dim pomerList As New frmListPomer(-1)
