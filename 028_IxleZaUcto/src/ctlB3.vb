@@ -71,6 +71,7 @@ Public Class ctlB3
         Dim rs As SqlClient.SqlDataReader
         cmd2.Connection = Connection
         Dim cmd As New SqlClient.SqlCommand(strQuery, Connection)
+        Dim bOK As Boolean = True
 
         ' Already stored items are not checked, so each call adds one more row for every matching
         ' document.
@@ -83,14 +84,15 @@ Public Class ctlB3
             ' Flushes every BatchSize statements, so a single command never grows past 100
             ' inserts.
             If BatchSizeCurrent >= BatchSize Then
-                CommitAndClear()
+                If Not CommitAndClear() Then bOK = False
             End If
 
         Loop
         ' Sends the remainder left after the last full batch. When no rows matched, the batch is
         ' empty and nothing is executed.
-        CommitAndClear()
+        If Not CommitAndClear() Then bOK = False
         rs.Close()
+        Return bOK
     End Function
 
 
@@ -107,12 +109,15 @@ Public Class ctlB3
         Dim cmd As New SqlClient.SqlCommand(qryB3, Connection)
 
         rs = cmd.ExecuteReader
-        rs.Read()
+        Try
+            rs.Read()
 
-        mesic = rs("Mesic")
-        rok = rs("Rok")
+            mesic = rs("Mesic")
+            rok = rs("Rok")
 
-        rs.Close()
+        Finally
+            rs.Close()
+        End Try
 
 
         ' Builds one row per rate: 10, 15 and 21. Only 15 and 21 add advance amounts, taken from
@@ -147,7 +152,7 @@ Public Class ctlB3
                 "from UCTO_Kontrolni_Hlaseni_Polozka kh " & vbLf & _
                 "join doklady d on d.ID = kh.ID_Dokladu " & vbLf & _
                 "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) as zaklad, sum(Cena_Celkem_DPH) as dan, sum(Cena_Celkem_PoSleve) + sum(Cena_Celkem_DPH) as CelekmsDph from DOKLADY_Polozky where DPHSazba = 15 group by id_doklad) DPH15 on d.ID = DPH15.ID_Doklad " & vbLf & _
-                "left join (select * from DOKLADY_Zalohy_DPHDoklady where (O_Castka_Celkem + S_Castka_Celkem + Z_Castka_Celkem) < 10000 and Year(Datum) = " & rok & " and Month(Datum) = " & mesic & " ) ZALOHY on d.ID = ZALOHY.ID_Zaloha " & vbLf & _
+                "left join (select ID_Zaloha, sum(S_Castka_Zaklad) as S_Castka_Zaklad, sum(S_Castka_DPH) as S_Castka_DPH, sum(Z_Castka_Zaklad) as Z_Castka_Zaklad, sum(Z_Castka_DPH) as Z_Castka_DPH from DOKLADY_Zalohy_DPHDoklady where (O_Castka_Celkem + S_Castka_Celkem + Z_Castka_Celkem) < 10000 and Year(Datum) = " & rok & " and Month(Datum) = " & mesic & " group by ID_Zaloha ) ZALOHY on d.ID = ZALOHY.ID_Zaloha " & vbLf & _
                 "where kh.ID_Kontrolni_Hlaseni = " & IDKh & " And kh.ID_Sekce = " & Sekce.B3 & vbLf & _
                 ") p group by sazba " & vbLf & _
                 "union " & vbLf & _
@@ -163,7 +168,7 @@ Public Class ctlB3
                 "from UCTO_Kontrolni_Hlaseni_Polozka kh " & vbLf & _
                 "join doklady d on d.ID = kh.ID_Dokladu " & vbLf & _
                 "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) as zaklad, sum(Cena_Celkem_DPH) as dan, sum(Cena_Celkem_PoSleve) + sum(Cena_Celkem_DPH) as CelekmsDph from DOKLADY_Polozky where DPHSazba = 21 group by id_doklad) DPH21 on d.ID = DPH21.ID_Doklad " & vbLf & _
-                "left join (select * from DOKLADY_Zalohy_DPHDoklady where (O_Castka_Celkem + S_Castka_Celkem + Z_Castka_Celkem) < 10000 and Year(Datum) = " & rok & " and Month(Datum) = " & mesic & " ) ZALOHY on d.ID = ZALOHY.ID_Zaloha " & vbLf & _
+                "left join (select ID_Zaloha, sum(S_Castka_Zaklad) as S_Castka_Zaklad, sum(S_Castka_DPH) as S_Castka_DPH, sum(Z_Castka_Zaklad) as Z_Castka_Zaklad, sum(Z_Castka_DPH) as Z_Castka_DPH from DOKLADY_Zalohy_DPHDoklady where (O_Castka_Celkem + S_Castka_Celkem + Z_Castka_Celkem) < 10000 and Year(Datum) = " & rok & " and Month(Datum) = " & mesic & " group by ID_Zaloha ) ZALOHY on d.ID = ZALOHY.ID_Zaloha " & vbLf & _
                 "where kh.ID_Kontrolni_Hlaseni = " & IDKh & " And kh.ID_Sekce = " & Sekce.B3 & vbLf & _
                 ") p group by sazba "
 
