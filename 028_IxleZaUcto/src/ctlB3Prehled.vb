@@ -64,12 +64,13 @@ Public Class ctlB3Prehled
 
         ' The header's month and year are read first because they are inlined into the advance
         ' filter below. Only the first row is read.
-        Dim rdrHeader As SqlDataReader = cmd.ExecuteReader()
-        rdrHeader.Read()
+        Using rdrHeader As SqlDataReader = cmd.ExecuteReader()
+            rdrHeader.Read()
 
-        mesic = rdrHeader("Mesic")
-        Rok = rdrHeader("Rok")
-        rdrHeader.Close()
+            mesic = rdrHeader("Mesic")
+            Rok = rdrHeader("Rok")
+            rdrHeader.Close()
+        End Using
 
         ' Builds the section 8 list for header IDKh. Each rate column adds the document's item
         ' sums for that rate (21, 15 or 10) to the matching advance amounts. Missing rows count as
@@ -207,7 +208,9 @@ where kh.ID_Kontrolni_Hlaseni = " & IDKh & " and kh.ID_Sekce =" & 8
             Case "Edit"
                 ' Uses only the first selected row, even though extended selection allows several.
                 ' Val turns the cell value into the number that Open receives.
-                Doklady.Prijate.Doklad.GetNew.Open(Val(GrdB3Prehled.Selected.Rows(0).Cells("ID_Doklad").Value))
+                If GrdB3Prehled.Selected.Rows.Count > 0 Then
+                    Doklady.Prijate.Doklad.GetNew.Open(Val(GrdB3Prehled.Selected.Rows(0).Cells("ID_Doklad").Value))
+                End If
 
         End Select
     End Sub
