@@ -40,8 +40,8 @@ Public Class ctlHlavni
         End Try
     End Sub
     ''' <summary>
-    ''' Returns the new ID even if the update fails, after the error is reported; if NewID itself
-    ''' throws, the result is 0.
+    ''' Returns the new ID, or 0 if updating the row fails, after the error is reported; NewID gives
+    ''' -1 when no ID could be got.
     ''' </summary>
     Private Function NoveHlaseni(ByVal Mesic As Integer, ByVal Rok As Integer) As Integer
 
@@ -72,6 +72,7 @@ Public Class ctlHlavni
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            ID = 0
         End Try
 
         Return ID
@@ -180,7 +181,10 @@ Public Class ctlHlavni
                 If NewForm.ShowDialog = Windows.Forms.DialogResult.OK Then
                     ' Arguments are passed (month, year) to NoveHlaseni but (year, month) to the
                     ' event, so check the order when editing either one.
-                    RaiseEvent IDUpdated(NoveHlaseni(NewForm.iMesic, NewForm.iRok), NewForm.iRok, NewForm.iMesic)
+                    Dim NoveID As Integer = NoveHlaseni(NewForm.iMesic, NewForm.iRok)
+                    If NoveID > 0 Then
+                        RaiseEvent IDUpdated(NoveID, NewForm.iRok, NewForm.iMesic)
+                    End If
                 End If
             Case "Delete"
                 If GrdHlavni.Selected.Rows.Count = 0 Then
@@ -188,6 +192,7 @@ Public Class ctlHlavni
                 Else
                     ' Only the first selected row is deleted, even when several are selected.
                     DeleteKh(CInt(GrdHlavni.Selected.Rows(0).Cells("ID").Value))
+                    Nacist()
                 End If
         End Select
     End Sub
