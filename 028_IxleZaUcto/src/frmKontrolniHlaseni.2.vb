@@ -122,6 +122,7 @@ Partial Public Class frmKontrolniHlaseni
                 Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
             End Try
         End If
+        frmPr.Dispose()
     End Sub
 
 End Class
