@@ -127,7 +127,7 @@ Partial Public Class frmKontrolniHlaseni
             Kod_Pod_Osoby39.Text = Trim(readerStav.Item("Kod_Pod_Osoby") & "")
             Jmeno_Prav_Osoby40.Text = Trim(readerStav.Item("Jmeno_Prav_Osoby") & "")
             Prijmeni_Pod_Osoby41.Text = Trim(readerStav.Item("Prijmeni_Pod_Osoby") & "")
-            FillListOfDruhOsoby(Typ_Pod_Osoby42, readerStav.Item("Typ_Pod_Osoby") & "")
+            FillListOfDruhOsoby(Typ_Pod_Osoby42, Trim(readerStav.Item("Typ_Pod_Osoby") & ""))
             Jmeno_Prav_Osoby_Obchodni43.Text = Trim(readerStav.Item("Jmeno_Prav_Osoby_Obchodni") & "")
 
         End While
