@@ -111,11 +111,12 @@ Partial Public Class frmKontrolniHlaseni
             ' Val turns a null or empty column into 0, so these manual fields show 0 while the
             ' fields above show empty text. Val always reads "." as the decimal separator,
             ' whatever the culture.
-            nmZaklady_Dane_A4_A5_ZSRucni.Text = Val(Reader("Zaklady_Dane_A4_A5_ZS_Rucni") & "")
-            nmZaklady_Dane_A4_A5_SSRucni.Text = Val(Reader("Zaklady_Dane_A4_A5_SS_Rucni") & "")
-            nmZaklady_Dane_B2_B3_ZSRucni.Text = Val(Reader("Zaklady_Dane_B2_B3_ZS_Rucni") & "")
-            nmZaklady_Dane_B2_B3_SSRucni.Text = Val(Reader("Zaklady_Dane_B2_B3_SS_Rucni") & "")
+            nmZaklady_Dane_A4_A5_ZSRucni.Text = Val(Convert.ToString(Reader("Zaklady_Dane_A4_A5_ZS_Rucni"), System.Globalization.CultureInfo.InvariantCulture))
+            nmZaklady_Dane_A4_A5_SSRucni.Text = Val(Convert.ToString(Reader("Zaklady_Dane_A4_A5_SS_Rucni"), System.Globalization.CultureInfo.InvariantCulture))
+            nmZaklady_Dane_B2_B3_ZSRucni.Text = Val(Convert.ToString(Reader("Zaklady_Dane_B2_B3_ZS_Rucni"), System.Globalization.CultureInfo.InvariantCulture))
+            nmZaklady_Dane_B2_B3_SSRucni.Text = Val(Convert.ToString(Reader("Zaklady_Dane_B2_B3_SS_Rucni"), System.Globalization.CultureInfo.InvariantCulture))
         End While
+        NETCore.Database.Close(Reader, SQLCommand)
     End Sub
 
 
