@@ -251,9 +251,9 @@ Partial Public Class frmKontrolniHlaseni
             UI.MsgboxTranslated("Max délka pole pro uložení jména podepisované osoby je 20 znaků.", MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         Else
-            ' The name is stored with all spaces removed, the same way it is counted for the
+            ' The name is stored with its inner spaces kept, though they are not counted for the
             ' limit.
-            SQLInsert.Parameters.Add("@Jmeno_Pod_Osoby", SqlDbType.NVarChar).Value = Trim(Replace(Jmeno_Pod_Osoby38.Text, " ", ""))
+            SQLInsert.Parameters.Add("@Jmeno_Pod_Osoby", SqlDbType.NVarChar).Value = Trim(Jmeno_Pod_Osoby38.Text)
         End If
 
         If Trim(Replace(Kod_Pod_Osoby39.Text, " ", "")).Length > 2 Then
@@ -263,13 +263,13 @@ Partial Public Class frmKontrolniHlaseni
             SQLInsert.Parameters.Add("@Kod_Pod_Osoby", SqlDbType.Char).Value = Trim(Replace(Kod_Pod_Osoby39.Text, " ", ""))
         End If
 
-        ' The limit of 255 is counted after spaces are removed, and the value is stored without
-        ' spaces as well.
+        ' The limit of 255 is counted after spaces are removed, but the value is stored with its
+        ' inner spaces kept.
         If Trim(Replace(Jmeno_Prav_Osoby40.Text, " ", "")).Length > 255 Then
             UI.MsgboxTranslated("Max délka pole pro uložení jména právnické osoby jsou 255 znaků.", MsgBoxStyle.Information, Nothing, "")
             Exit Sub
         Else
-            SQLInsert.Parameters.Add("@Jmeno_Prav_Osoby", SqlDbType.NVarChar).Value = Trim(Replace(Jmeno_Prav_Osoby40.Text, " ", ""))
+            SQLInsert.Parameters.Add("@Jmeno_Prav_Osoby", SqlDbType.NVarChar).Value = Trim(Jmeno_Prav_Osoby40.Text)
         End If
 
         If Trim(Prijmeni_Pod_Osoby41.Text).Length > 36 Then
