@@ -9,6 +9,7 @@ Partial Public Class frmKontrolniHlaseni
     ''' message and neither saves the file nor runs the UPDATE.
     ''' </summary>
     Public Function ExportToXML(ByVal File As String) As Boolean
+        Dim rEx As SqlClient.SqlDataReader = Nothing
 
         Try
             Dim LcA1 As New List(Of DokladA1)
@@ -23,7 +24,7 @@ Partial Public Class frmKontrolniHlaseni
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = Core.NETCore.Database.Connection
             cmd.CommandText = CtlA1.GetViewQuery()
-            Dim rEx As SqlClient.SqlDataReader = cmd.ExecuteReader
+            rEx = cmd.ExecuteReader
             ' A1 numbers rows purely by read order from 1 and ignores any Poradi. The row order of
             ' the view decides c_radku.
             Dim cn As Integer = 1
@@ -70,6 +71,8 @@ Partial Public Class frmKontrolniHlaseni
                 dA2.DPPD = Trim(rEx("DPPD") & "")
                 dA2.KodStatu = Trim(rEx("ZkratkaStat") & "")
                 ' "& """ turns a NULL amount into an empty attribute instead of raising on DBNull.
+                ' Slot 1 takes the zero-rate base and its tax computed at 21 %, the grid's "Daň 1
+                ' (dopočtená)".
                 dA2.ZakladDane1 = rEx("Zaklad0") & ""
                 dA2.ZakladDane2 = rEx("Zaklad15") & ""
                 dA2.ZakladDane3 = rEx("Zaklad10") & ""
@@ -777,6 +780,8 @@ Partial Public Class frmKontrolniHlaseni
             MsgBox("U nektereho z dokladu neni uveden DIC")
             Return False
         Catch ex2 As Exception
+        Finally
+            If rEx IsNot Nothing AndAlso Not rEx.IsClosed Then rEx.Close()
         End Try
 
         Return True
