@@ -7,9 +7,11 @@ Public Class frmListKodRezimuPlneni
     ''' -1 means no code was returned. It is set only when the dialog closes with OK.
     ''' </summary>
     Public iIDSelected As Integer = -1
+    Private iIDPreselected As Integer = -1
     Sub New(IDSelected As Integer)
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
+        iIDPreselected = IDSelected
         Call Nacist()
     End Sub
 
@@ -19,7 +21,7 @@ Public Class frmListKodRezimuPlneni
             Me.Grd.LoadData(strQuery, True)
 
             For idx = 0 To Grd.Rows.Count - 1
-                If Me.Grd.Rows(idx).Cells("ID").Value = iIDSelected Then
+                If Me.Grd.Rows(idx).Cells("ID").Value = iIDPreselected Then
                     Me.Grd.Rows(idx).Selected = True
                     Me.Grd.Rows(idx).Activate()
                     Exit For
