@@ -84,10 +84,15 @@ Public Class frmRozdil_DPH_UCTO
             ' The timeout is in seconds.
             cmd.CommandTimeout = 50000
 
-            tbl = New DataTable
-            tbl.Load(cmd.ExecuteReader())
-            Me.Grd.DataSource = tbl
-            Database.Close(cmd)
+            Try
+                tbl = New DataTable
+                Using rdr As SqlDataReader = cmd.ExecuteReader()
+                    tbl.Load(rdr)
+                End Using
+                Me.Grd.DataSource = tbl
+            Finally
+                Database.Close(cmd)
+            End Try
 
             tbl.Columns("Datum").ReadOnly = True
 
