@@ -296,6 +296,7 @@ Public Class frmRozvaha
                 Tisk.Tag = ResultGenerator.ID
                 Tisk.Nacist()
                 Tisk.ShowDialog()
+                Tisk.Dispose()
         End Select
     End Sub
 
