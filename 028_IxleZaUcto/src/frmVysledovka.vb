@@ -322,6 +322,7 @@ Public Class frmVysledovka
                 Form.Tag = Me.ResultGenerator.ID
                 Form.Nacist()
                 Form.ShowDialog()
+                Form.Dispose()
         End Select
     End Sub
 
