@@ -16,9 +16,9 @@ Public Class frmZamenaUctu
         cmd.CommandTimeout = 300
 
         Try
-            Dim ucetNovy As String = Replace(txtUcetNovy.Text, "'", "''")
-            Dim ucetPuvodni As String = Replace(txtUcetPuvodni.Text, "'", "''")
-            If (chkPartner.Checked = False) Then
+            Dim ucetNovy As String = Replace(prevodUcetNovy, "'", "''")
+            Dim ucetPuvodni As String = Replace(prevodUcetPuvodni, "'", "''")
+            If (prevodPartner = False) Then
                 If chkPrevodUctuMD.Checked Then
                     'Standartni postup na MD strane - prekopirovani UCT_MD_Raw a UCT_MD. Bere se v potaz vyplneni strediska a mesice a roku 
 
@@ -108,6 +108,10 @@ Public Class frmZamenaUctu
     End Sub
 
     Dim WithEvents bg As New System.ComponentModel.BackgroundWorker
+    Private prevodUcetNovy As String = ""
+    Private prevodUcetPuvodni As String = ""
+    Private prevodPartner As Boolean = False
+    Private prevodChyba As String = ""
 
     Private Sub PrmPrevodZustatku_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If bg.IsBusy Then
@@ -127,10 +131,18 @@ Public Class frmZamenaUctu
         chkPrevodMesic.Enabled = False
         cboRok.Enabled = False
         cboMesic.Enabled = False
+        cboStredisko.Enabled = False
+        chkPartner.Enabled = False
+        CtlPartner1.Enabled = False
+        btnSelectPartner.Enabled = False
         btnSpustit.Enabled = False
         UA1.Visible = True
         UA1.Start(True)
 
+        prevodUcetNovy = txtUcetNovy.Text
+        prevodUcetPuvodni = txtUcetPuvodni.Text
+        prevodPartner = chkPartner.Checked
+        prevodChyba = ""
         bg.RunWorkerAsync()
 
 
@@ -141,6 +153,7 @@ Public Class frmZamenaUctu
             Prevest()
             e.Result = 1
         Catch ex As Exception
+            prevodChyba = ex.Message
             e.Result = 0
         End Try
     End Sub
@@ -156,11 +169,15 @@ Public Class frmZamenaUctu
         chkPrevodMesic.Enabled = True
         cboRok.Enabled = True
         cboMesic.Enabled = True
+        cboStredisko.Enabled = True
+        chkPartner.Enabled = True
+        CtlPartner1.Enabled = chkPartner.Checked
+        btnSelectPartner.Enabled = True
         btnSpustit.Enabled = True
         If Val(e.Result & "") = 1 Then
             Ixleza.Controls.UI.MsgboxTranslated(Me.LoadObject("msg3", "Převod je dokončen."), MsgBoxStyle.Information)
         Else
-            Ixleza.Controls.UI.MsgboxTranslated(Me.LoadObject("msg2", "Při převodu zůstatků došlo k chybě."))
+            Ixleza.Controls.UI.MsgboxTranslated(Me.LoadObject("msg2", "Při převodu zůstatků došlo k chybě.") & vbCrLf & prevodChyba)
         End If
 
     End Sub
