@@ -236,6 +236,7 @@ Partial Public Class frmSyncManager
             SaveConfiguration(False)
             ConnectToSyncServer()
         End If
+        fm.Dispose()
 
     End Sub
 
