@@ -144,7 +144,7 @@ Partial Public Class frmSyncManager
                                 li.Value = Trim(List_Suppliers("Nazev") & "")
                                 li.SubItems("Zkratka").Value = Trim(List_Suppliers("JeDodavatel_Zkratka") & "")
                                 li.SubItems("ID").Value = Val(List_Suppliers("ID") & "")
-                                li.SubItems("Stav").Value = lblStateInfo.Text & TranslateObject("UNIMESSAGE", "SyncNotAttached", "<nepřiřazeno>")
+                                li.SubItems("Stav").Value = TranslateObject("UNIMESSAGE", "SyncNotAttached", "<nepřiřazeno>")
                                 li.SubItems("Stav").Appearance.Image = My.Resources.Warning_16
                                 ' A Tag of -1 means the central supplier has no local partner yet.
                                 ' A positive Tag is the local partner ID. Select all, deselect
@@ -181,6 +181,10 @@ Partial Public Class frmSyncManager
                     ' On a loading error the panel turns red but the options and Start are still
                     ' enabled. Exit Sub skips the connected status, and the Finally block still
                     ' runs first.
+                    If Not List_Brands Is Nothing Then List_Brands.Close()
+                    Database.Close(List_cm_Brands)
+                    If Not List_Suppliers Is Nothing Then List_Suppliers.Close()
+                    Database.Close(List_cm_Suppliers)
                     lblStateInfo.Text = "Error: " & ex.Message.ToString
                     imgState.Image = My.Resources.Database_Online_32
                     pnStateInfo.Appearance.BackColor = Color.LavenderBlush
