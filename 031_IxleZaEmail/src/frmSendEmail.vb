@@ -166,6 +166,10 @@ Public Class frmSendEmail
     End Sub
 
     Private Function ValidateForm() As Boolean
+        If cboFrom.SelectedItem Is Nothing Then
+            MsgboxTranslated("Není nastaven žádný odesílatel.", MsgBoxStyle.Exclamation, Nothing, "")
+            Return False
+        End If
         Return True
     End Function
 
@@ -192,7 +196,7 @@ Public Class frmSendEmail
 
 
                 Case "Delete"
-                    For Each item As Infragistics.Win.UltraWinListView.UltraListViewItem In lstAttachments.SelectedItems
+                    For Each item As Infragistics.Win.UltraWinListView.UltraListViewItem In lstAttachments.SelectedItems.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem)().ToArray()
                         lstAttachments.Items.Remove(item)
                     Next
                     ' Removal clears the selection, so Delete is disabled again.
