@@ -157,6 +157,7 @@ Public Class frmSendMultiEmail
         ' The form is disabled while messages go out. It is re-enabled in Finally, so a cancelled
         ' close leaves it usable.
         Me.Enabled = False
+        Dim Sent As New List(Of UltraListViewItem)
         Try
             If Me.DialogResult = Windows.Forms.DialogResult.OK Then
                 If ValidateForm() Then
@@ -196,6 +197,8 @@ Public Class frmSendMultiEmail
                         If Not EmailFrom.Email.SendMessage(Msg) Then
                             e.Cancel = True
                             Ixleza.Controls.UI.MsgboxTranslated("Zprávu příjemci: " & lstPrijemci.CheckedItems(i).Value & " se nepodařilo odeslat.", MsgBoxStyle.Exclamation)
+                        Else
+                            Sent.Add(lstPrijemci.CheckedItems(i))
                         End If
                         ' The CRM session is added for every recipient the loop reaches, whether
                         ' or not SendMessage returned True.
@@ -229,8 +232,12 @@ Public Class frmSendMultiEmail
                 End If
             End If
         Catch ex As Exception
+            e.Cancel = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
+            For Each SentItem As UltraListViewItem In Sent
+                SentItem.CheckState = CheckState.Unchecked
+            Next
             Me.Enabled = True
         End Try
     End Sub
@@ -265,7 +272,11 @@ Public Class frmSendMultiEmail
                         Next
                     End If
                 Case "Delete"
+                    Dim Selected As New List(Of UltraListViewItem)
                     For Each item As UltraListViewItem In lstAttachments.SelectedItems
+                        Selected.Add(item)
+                    Next
+                    For Each item As UltraListViewItem In Selected
                         lstAttachments.Items.Remove(item)
                     Next
                     ' After removal the selection is empty, so this disables Delete.
