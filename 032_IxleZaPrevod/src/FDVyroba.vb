@@ -342,7 +342,7 @@ Partial Public Class FDVyroba
 
         If grdMaterial.SelectedID("ID_Parent") = Enums.SkladDilType.Zbozi Then
             'Pokud se jedná o zboží otevře se karta dílu přijaté položky
-            Dim IDzbozi As Integer = grdMaterial.SelectedID("ID_Dil")
+            Dim IDzbozi As Integer = grdMaterial.SelectedID("ID_Produkt")
             ' IDs of 0 or less, including a missing value read as 0, open nothing.
             If IDzbozi > 0 Then
                 ' The card is opened in the context of the order's target warehouse.
