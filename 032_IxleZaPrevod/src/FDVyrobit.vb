@@ -165,7 +165,7 @@ Public Class FDVyrobit
                             "           LEFT  JOIN " &
                             "           std_Produkty KS ON SKLAD_Produkty_Kusovnik.ID_Dil=KS.ID " &
                             "			LEFT JOIN " &
-                            "			(SELECT SUM(MJ_Fifo) - Sum(MJ_Rezervace) as Skladem , SKLAD_Produkty.ID_Parent " &
+                            "			(SELECT SUM(MJ_Fifo) - Sum(isnull(MJ_Rezervace,0.00)) as Skladem , SKLAD_Produkty.ID_Parent " &
                             "               FROM SKLAD_Karty JOIN SKLAD_Produkty on SKLAD_Karty.ID_Produkt=SKLAD_Produkty.ID " &
                             "               WHERE  SKLAD_Karty.ID_Sklad=" & iIDSklad &
                             "              GROUP BY SKLAD_Produkty.ID_Parent) Sklady on SKLADY.ID_PArent=PD.ID" &
