@@ -19,6 +19,10 @@ Public Class FrmPrevod
     Dim iIDSkladCil As Integer = -1
     Dim AddNewMode As Boolean = False
     ''' <summary>
+    ''' Set by Ulozit: True only when both updates of the last call succeeded.
+    ''' </summary>
+    Dim UlozitOK As Boolean = False
+    ''' <summary>
     ''' Stays False until the constructor finishes, so the combo ValueChanged handlers do not reload
     ''' items while Nacist is still filling the combos.
     ''' </summary>
@@ -60,6 +64,7 @@ Public Class FrmPrevod
             ' Only the first row is read.
             Dim cmd As New SqlClient.SqlCommand("SELECT * from DOKLADY_Prevody where ID=" & iID, Database.Connection)
             Dim reader As SqlClient.SqlDataReader = cmd.ExecuteReader()
+            Try
             If reader.Read Then
 
                 If AddNewMode = True Then
@@ -117,7 +122,9 @@ Public Class FrmPrevod
             ' The reader is closed before the items control runs its own commands on the shared
             ' Database.Connection. An open SqlDataReader blocks other commands on the same
             ' connection.
-            Database.Close(reader, cmd)
+            Finally
+                Database.Close(reader, cmd)
+            End Try
 
             Synaptic_Prevod_Polozky1.Nacist(iID, CboSkladZdroj.SelectedItem.DataValue, CboSkladCil.SelectedItem.DataValue, CboDruhPrijmu.SelectedItem.DataValue, CboDruhVydeje.SelectedItem.DataValue, iIDPrijemka, iIDVydejka)
 
@@ -135,6 +142,7 @@ Public Class FrmPrevod
     ''' 350.5. A transfer with no items gets 0 through isnull.
     ''' </summary>
     Public Sub Ulozit()
+        UlozitOK = False
         Dim cmd As New SqlClient.SqlCommand
         cmd.Connection = Database.Connection
         Try
@@ -168,6 +176,7 @@ Public Class FrmPrevod
             cmd.Parameters.Add("@id", SqlDbType.Int)
             cmd.Parameters("@id").Value = iID
             cmd.ExecuteNonQuery()
+            UlozitOK = True
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
         Finally
@@ -204,6 +213,7 @@ Public Class FrmPrevod
         If DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If Not UlozitOK Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -279,8 +289,12 @@ Public Class FrmPrevod
         If AddNewMode = True Then
             If Ixleza.Controls.UI.MsgboxTranslated("Převod ještě není uložen. Přejete si nyní převod uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Ulozit()
-                AddNewMode = False
-                Cancel = False
+                If UlozitOK Then
+                    AddNewMode = False
+                    Cancel = False
+                Else
+                    Cancel = True
+                End If
             Else
                 Cancel = True
             End If
