@@ -23,6 +23,7 @@ Public Class Polozka
     Private iIDSkladZdroj As Int32 = -1
     Private iIDSkladCil As Int32 = -1
     Private iPrijatoNaSklad As Boolean = False
+    Private iUlozitChyba As Boolean = False 'uložení selhalo
 #End Region
 
     ''' <summary>
@@ -113,6 +114,7 @@ Public Class Polozka
 
     'uloží data
     Private Sub Ulozit()
+        iUlozitChyba = False
         Try
             ' Only an UPDATE is run, so the row with iID must already exist before the dialog
             ' opens. If it does not, zero rows change and nothing is reported.
@@ -149,10 +151,11 @@ Public Class Polozka
             sqlCom.Parameters.AddWithValue("@ID", iID)
             sqlCom.ExecuteNonQuery()
             Database.Close(sqlCom)
-            ' This uses the warehouse IDs passed to the constructor, not the combo selections, and
+            ' This uses the warehouses selected in the combos, the same ones saved above, and
             ' runs only after the UPDATE has executed.
-            Transfer.AddChainedItem(iIDSkladZdroj, iIDSkladCil, iIDPrevodka, iID)
+            Transfer.AddChainedItem(CInt(Me.CboSkladZdroj.SelectedItem.DataValue), CInt(Me.CboSkladCil.SelectedItem.DataValue), iIDPrevodka, iID)
         Catch ex As Exception
+            iUlozitChyba = True
             ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
         End Try
@@ -272,6 +275,7 @@ Public Class Polozka
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If iUlozitChyba Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -279,6 +283,7 @@ Public Class Polozka
         If Me.DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() Then
                 Ulozit()
+                If iUlozitChyba Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
