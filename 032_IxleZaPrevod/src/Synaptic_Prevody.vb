@@ -105,9 +105,9 @@ Public Class Synaptic_Prevody
                     Case User.RoleSectionOption.Omezene_jen_vlastni
                         S = "SELECT * FROM (" & S & ") DTBL  WHERE ID_Uzivatel = " & CurrentConnection.mdCurrent.User.ID & ""
                     Case User.RoleSectionOption.Omezeni_vlastni_nebo_sklad
-                        ' Both conditions must hold: the user's own transfers, and only those
+                        ' Either condition suffices: the user's own transfers, or those
                         ' touching the session warehouse.
-                        S = "SELECT * FROM (" & S & ") DTBL  WHERE ID_Uzivatel = " & CurrentConnection.mdCurrent.User.ID & " AND (ID_SkladZdroj=" & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & " OR ID_SkladCil=" & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & ") "
+                        S = "SELECT * FROM (" & S & ") DTBL  WHERE (ID_Uzivatel = " & CurrentConnection.mdCurrent.User.ID & " OR ID_SkladZdroj=" & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & " OR ID_SkladCil=" & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & ") "
                     Case User.RoleSectionOption.Zakazano
                         ' A forbidden section still lists transfers of the session warehouse, the
                         ' same as the warehouse-only option.
