@@ -8,7 +8,7 @@ Public Class TiskStitek
 
     Public ReadOnly Property Printer() As String
         Get
-            ' Read only after OK. With nothing selected, SelectedItem is Nothing and this throws.
+            ' Read only after OK, which closes only with a printer and a template selected.
             Return Trim(CboTiskarna.SelectedItem.DisplayText)
         End Get
     End Property
@@ -55,6 +55,7 @@ Public Class TiskStitek
     Private Sub CboDokument_EditorButtonClick(sender As Object, e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles CboDokument.EditorButtonClick
         If e.Button.Key = "Set" Then
 
+            If CboDokument.SelectedItem Is Nothing Then Exit Sub
             Core.Printing.UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
         End If
     End Sub
@@ -83,6 +84,10 @@ Public Class TiskStitek
     End Sub
 
     Private Sub BtnOk_Click(sender As Object, e As EventArgs) Handles BtnOk.Click
+        If CboTiskarna.SelectedItem Is Nothing OrElse CboDokument.SelectedItem Is Nothing Then
+            Me.DialogResult = Windows.Forms.DialogResult.None
+            Exit Sub
+        End If
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
