@@ -11,7 +11,7 @@ Public Class Translator
             ' Val returns a Double, which is narrowed to Integer on assignment. A fraction is
             ' rounded to the nearest whole number, with ties going to the even one, so "12.5"
             ' becomes 12 and "13.5" becomes 14. A value beyond the Integer range throws
-            ' OverflowException, which the control walk below swallows.
+            ' OverflowException, which the control walk below catches and writes to the trace.
             Dim intID As Integer
             ' Only the two marker strings are removed; Val then reads the leading number and
             ' stops at the first other character, skipping blanks on the way. Tag "<LS:27#>"
@@ -802,14 +802,14 @@ Public Class Translator
         ' from the table for the language active at the time of the call, so a later language
         ' change needs a new call.
         Dim ctl As System.Windows.Forms.Control
-        ' The empty Catch covers the whole loop. The first exception stops the walk of this
-        ' container without a message, so controls after the failing one keep their
-        ' design-time text. Causes include a Tag whose type has no Contains taking a string,
-        ' or a key too large for an Integer. A recursive call has its own Try, so an exception
-        ' deep in a nested panel ends only that panel's walk; the parent loop carries on with
-        ' its next control.
-        Try
+        ' The Catch covers one control at a time. An exception leaves that control with its
+        ' design-time text and is written to the trace output; the walk carries on with the
+        ' next control. Causes include a Tag whose type has no Contains taking a string,
+        ' or a key too large for an Integer. A recursive call has its own Try for each
+        ' control, so an exception deep in a nested panel affects only that control; the
+        ' parent loop carries on with its next control.
             For Each ctl In container.Controls
+                Try
                 ' Trimming is set on every ILabel, tagged or not, so this walk also changes
                 ' how untranslated labels cut long text. A translated caption longer than the
                 ' design text ends with an ellipsis character within the line limit.
@@ -822,7 +822,7 @@ Public Class Translator
                     DirectCast(ctl, Ixleza.Controls.IStandardButton).Appearance.TextTrimming = Infragistics.Win.TextTrimming.EllipsisCharacterWithLineLimit
                 End If
                 ' The Nothing check must come first: calling Contains on Nothing would throw,
-                ' and through the Catch that would end the walk for all remaining siblings.
+                ' and through the Catch that would skip the rest of this control's handling.
                 If Not ctl.Tag Is Nothing Then
                     ' Tag is an Object, so Contains is bound at run time and only behaves as a
                     ' text test when the tag is a String. The test is case-sensitive, so a tag
@@ -843,9 +843,10 @@ Public Class Translator
                 If ctl.Controls.Count > 0 AndAlso Not TypeOf (ctl) Is UserControl Then
                     TranslateContainer(ctl)
                 End If
+                Catch ex As Exception
+                    System.Diagnostics.Trace.WriteLine(ex.ToString())
+                End Try
             Next
-        Catch
-        End Try
     End Sub
 
     ''' <summary>
