@@ -40,6 +40,7 @@ Public Class Add_BankUcet
             ElseIf CInt(Val(dr.Item("TypUctu") & "")) = 2 Then
                 OptZahranicni.Checked = True
                 TabControl1.SelectedIndex = 1
+                TxtBankaAdresa_Zahranicni.Tag = CInt(Val(dr.Item("ID_Banka") & ""))
             End If
             Core.NETCore.Ciselniky.Ciselnik.FillList(19, CboMena, 2, CInt(Val(dr.Item("ID_Mena") & "")), False, " ", enums_CntrSortType.NotSet, enums_CntrSortOrder.Ascending)
             Core.NETCore.Ciselniky.Ciselnik.FillList(116, CboVolitelny_1, 1, CInt(Val(dr.Item("Ostatni_1_Typ") & "")), True, " ", enums_CntrSortType.NotSet, enums_CntrSortOrder.Ascending)
@@ -105,18 +106,24 @@ Public Class Add_BankUcet
             End If
             Dim cm As New SqlCommand("SELECT ID from UZIVATELE_BankovniUcty where ID=" & iIDUcet, Database.Connection)
             Dim dr As SqlDataReader = cm.ExecuteReader
-            If dr.Read Then
-                ' The later UPDATEs find the row by iIDUcet. An ID not found here is therefore
-                ' replaced by a fresh one from Database.NewID, and that row is given to
-                ' iIDUzivatel before any field is written.
-                iIDUcet = dr.Item("ID")
-            Else
+            Dim bNovy As Boolean = True
+            Try
+                If dr.Read Then
+                    ' The later UPDATEs find the row by iIDUcet. An ID not found here is therefore
+                    ' replaced by a fresh one from Database.NewID, and that row is given to
+                    ' iIDUzivatel before any field is written.
+                    iIDUcet = dr.Item("ID")
+                    bNovy = False
+                End If
+            Finally
+                Database.Close(dr, cm)
+            End Try
+            If bNovy Then
                 iIDUcet = Database.NewID("UZIVATELE_BankovniUcty")
                 Dim cx As New SqlCommand("UPDATE UZIVATELE_BankovniUcty SET ID_Uzivatel=" & iIDUzivatel & " WHERE ID=" & iIDUcet, Database.Connection)
                 cx.ExecuteNonQuery()
                 Database.Close(cx)
             End If
-            Database.Close(dr, cm)
             If OptTuzemsky.Checked = True Then
                 ' Only the fields of the domestic tab are written. CisloUctu gets Val of the
                 ' normalized text, which stops at the first character that is not a digit:
@@ -157,8 +164,8 @@ Public Class Add_BankUcet
             End If 'OptTuzemsky
             If OptZahranicni.Checked = True Then
                 ' Foreign accounts leave CisloUctu_Predcisli untouched. ID_Banka comes from the
-                ' Tag of TxtBankaAdresa_Zahranicni, which only BtnCisBankaZahr_Click sets; Nacist
-                ' does not fill it.
+                ' Tag of TxtBankaAdresa_Zahranicni, which BtnCisBankaZahr_Click sets and Nacist
+                ' fills for a stored foreign account.
                 Dim sSQL As String = "UPDATE UZIVATELE_BankovniUcty SET " &
                     "TypUctu=2, " & 'Zahraniční
                     "CisloUctu_Text=@CisloUctu_Text, " & _
