@@ -755,10 +755,9 @@ Namespace Export.VarioVydane
          Me.iTypFaktury = _TypFA
          Me.iTypText = _TypText
 
-         ' ZmenaID is always 1 and DatumVytvoreni is the moment this object is built, for every
-         ' Faktura made by this constructor.
+         ' ZmenaID is always 1 for every Faktura made by this constructor.
          Me.iZmenaID = 1
-         Me.iDatumVytvoreni = Now()
+         Me.iDatumVytvoreni = _DatumVytvoreni
          Me.iPredkontace = _Predkontace
          Me.iUcetniJednotka = _UcetniJednotka
 
