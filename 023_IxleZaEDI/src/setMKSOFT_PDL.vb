@@ -228,7 +228,7 @@ Public Class setMKSOFT_PDL
   End Sub
 
   Private Sub btnSelectFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectFolder.Click
-    Dim fbd As New FolderBrowserDialog
+    Using fbd As New FolderBrowserDialog
     ' A stored folder that is empty or no longer exists falls back to the application directory.
     If IO.Directory.Exists(txtDefaultFolder.Text) Then
       fbd.SelectedPath = txtDefaultFolder.Text
@@ -239,5 +239,6 @@ Public Class setMKSOFT_PDL
     If fbd.ShowDialog = Windows.Forms.DialogResult.OK Then
       txtDefaultFolder.Text = fbd.SelectedPath
     End If
+    End Using
   End Sub
 End Class

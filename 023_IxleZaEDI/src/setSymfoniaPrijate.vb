@@ -97,7 +97,7 @@ Public Class setSymfoniaPrijate
     End Sub
 
     Private Sub btnSelectFolder_Click(sender As System.Object, e As System.EventArgs) Handles btnSelectFolder.Click
-        Dim Fbrow As New FolderBrowserDialog
+        Using Fbrow As New FolderBrowserDialog
         ' An empty or nonexistent path starts the browser in the application folder instead.
         If System.IO.Directory.Exists(txtDefaultFolder.Text) = True Then
             Fbrow.SelectedPath = txtDefaultFolder.Text
@@ -109,6 +109,7 @@ Public Class setSymfoniaPrijate
         If Fbrow.ShowDialog() = Windows.Forms.DialogResult.OK Then
             txtDefaultFolder.Text = Fbrow.SelectedPath
         End If
+        End Using
     End Sub
 
 End Class
