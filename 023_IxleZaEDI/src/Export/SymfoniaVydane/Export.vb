@@ -676,8 +676,8 @@ Public Class Export
 
 
    ''' <summary>
-   ''' This sums the foreign-currency line totals after discount for document ID, and Kurz is not
-   ''' used. A NULL Cena_Celkem_PoSleve_Cizi fails the conversion and throws.
+   ''' This sums the foreign-currency line totals after discount for document ID and converts the
+   ''' sum and VatEur at Kurz. A NULL Cena_Celkem_PoSleve_Cizi fails the conversion and throws.
    ''' </summary>
    Private Function GetHeaderPriceInvoicePLN(ByVal ID As Integer, ByVal Kurz As Double, ByVal VatEur As Double) As Double
         Dim SqlDbConn As New SqlClient.SqlCommand
@@ -690,7 +690,7 @@ Public Class Export
         End While
         Drw.Close()
 
-        Return Round(Total + VatEur).Cislo_Zaokrouhlene
+        Return Round(Total * Kurz).Cislo_Zaokrouhlene + Round(VatEur * Kurz).Cislo_Zaokrouhlene
     End Function
 
     Private Function GetHeaderPriceInvoicePLNNetto(ByVal ID As Integer, ByVal Kurz As Double) As Double
