@@ -755,6 +755,7 @@ Public Class Export
             PriceHead += CDbl(Trim(SqlReadDok("Cena_Celkem_PoSleve_Cizi")))
 
         End While
+        SqlReadDok.Close()
 
         GetHeaderPriceInvoicePLN = UtilsNumeric.Round(PriceHead * Kurz, Utils.Enums.RoundStyle.Cislo, Utils.Enums.RoundType._2des).Cislo_Zaokrouhlene + UtilsNumeric.Round(VatEur * Kurz, Utils.Enums.RoundStyle.Cislo, Utils.Enums.RoundType._2des).Cislo_Zaokrouhlene
 
@@ -780,6 +781,7 @@ Public Class Export
             PriceHead += CDbl(Trim(SqlReadDok("Cena_Celkem_PoSleve_Cizi")))
 
         End While
+        SqlReadDok.Close()
 
         GetHeaderPriceInvoicePLNNetto = UtilsNumeric.Round(UtilsNumeric.Round(PriceHead, Utils.Enums.RoundStyle.Cislo, Utils.Enums.RoundType._2des).Cislo_Zaokrouhlene * Kurz, Utils.Enums.RoundStyle.Cislo, Utils.Enums.RoundType._2des).Cislo_Zaokrouhlene
 
@@ -805,6 +807,7 @@ Public Class Export
             PriceHead += UtilsNumeric.Round(CDbl(Trim(SqlReadDok("Cena_Celkem_PoSleve_Cizi"))), Utils.Enums.RoundStyle.Cislo, Utils.Enums.RoundType._2des).Cislo_Zaokrouhlene
 
         End While
+        SqlReadDok.Close()
 
         GetHeaderPriceInvoiceEURNetto = UtilsNumeric.Round(PriceHead, Utils.Enums.RoundStyle.Cislo, Utils.Enums.RoundType._2des).Cislo_Zaokrouhlene
 
