@@ -197,6 +197,28 @@ Public Class EDITests
     End Sub
 
     ''' <summary>
+    ''' Symfonia's issued documents: a domestic invoice with no foreign currency and a corrective document (a storno
+    ''' of an invoice) are written, each line of theirs with all 34 fields.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportToOtherIS_SymfoniaWritesADomesticInvoiceAndACorrectiveDocumentWithAllTheirFields()
+        Dim IDPartner = Partner()
+        For Storno = 0 To 1
+            Dim ID = CInt(Value("INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, StornoDoklad, Cislo_Dokladu, Castka, Castka_Celkem, ID_Mena, Kurz2, Datum, Datum_Splatnost, Datum_ZdanPlneni, ID_Kontakt) " &
+                                "VALUES (2, 1, " & Storno & ", 'EDITEST-S" & Storno & "', 100, 121, 1, 1, '20290215', '20290215', '20290215', @ID); SELECT SCOPE_IDENTITY()", IDPartner))
+            Value("INSERT INTO DOKLADY_DPH (ID_Doklad, Sazba, Zaklad, Dan, SDani) VALUES (@ID, 21, 100, 21, 121)", ID)
+        Next
+        Dim FileName = TempFile(".csv")
+        Export(IxleZa.EDI.Export.ExportType.SymfoniaVydaneDokladyCSV, New Date(2029, 2, 1), New Date(2029, 2, 28), FileName, Function() File.ReadAllText(FileName).Contains("EDITEST-S1"))
+        ' Each document's line and its VAT row's two lines, every field followed by "|".
+        For Each Cislo In {"EDITEST-S0", "EDITEST-S1"}
+            Dim Lines = File.ReadAllLines(FileName).Where(Function(l) l.Contains(Cislo)).ToList
+            Assert.Equal(3, Lines.Count)
+            Assert.All(Lines, Sub(l) Assert.Equal(35, l.Split("|"c).Length))
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Pohoda's received documents: a received invoice made through Core gets the next internal number of
     ''' the received invoices' series, which the file carries as the number beside the supplier's number.
     ''' </summary>
