@@ -303,7 +303,7 @@ Public Class FrmImport
                     ' here and ends as SYSTEMERR.
                     Dim strSheetName As String = DTSchema.Rows(0).Item("TABLE_NAME")
 
-                    ExcelOleDBComm.CommandText = "SELECT * FROM [" + strSheetName + "$]"
+                    ExcelOleDBComm.CommandText = "SELECT * FROM [" + strSheetName + If(strSheetName.TrimEnd("'"c).EndsWith("$"), "", "$") + "]"
                     ExcelOleDBComm.Connection = ExcelOleDBConn
                     Using oleDBAdp As New OleDb.OleDbDataAdapter
                         oleDBAdp.SelectCommand = ExcelOleDBComm
