@@ -58,7 +58,7 @@ Namespace Import.Doklady.DodaciList
                 Case 0
                     MsgboxTranslated(1, MsgBoxStyle.Critical)
                     dd.Readed = False
-                    Exit Function
+                    Return dd
                 Case 1
                     head = 0
                 Case Else
@@ -72,7 +72,7 @@ Namespace Import.Doklady.DodaciList
                     sel.ShowDialog()
                     If sel.DialogResult <> Windows.Forms.DialogResult.OK Then
                         dd.Readed = False
-                        Exit Function
+                        Return dd
                     Else
                         ' DokladID is used as the zero-based index of both HEADER and DELIVERY
                         ' below.
