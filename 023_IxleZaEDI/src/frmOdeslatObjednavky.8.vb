@@ -39,13 +39,13 @@ Partial Public Class frmOdeslatObjednavky
                         BrandName = Trim(itm.SubItems("objvyrobce").Value & "")
                     ElseIf Not UsesBrandResolution And UsesPrefixResolution Then 'pokud dodavatel používá rozřešení prefixů
                         ' Prefix resolution joins the prefix and the code with no separator, for
-                        ' example "AB" and "123" give "AB123". Brand is sent empty only when
-                        ' prefix resolution is on and brand resolution is off.
+                        ' example "AB" and "123" give "AB123". Brand is sent empty whenever
+                        ' brand resolution is off.
                         ProductCode = Trim(itm.SubItems("objprefix").Value & "") & Trim(itm.SubItems("objcislo").Value & "")
                         BrandName = ""
                     ElseIf Not UsesBrandResolution And Not UsesPrefixResolution Then 'pokud dodavatel nepoužívá ani prefix ani rozřešení značek
                         ProductCode = Trim(itm.SubItems("objcislo").Value & "")
-                        BrandName = Trim(itm.SubItems("objvyrobce").Value & "")
+                        BrandName = ""
                     ElseIf UsesBrandResolution And UsesPrefixResolution Then 'pokud dodavatel používá i prefix i rozřešení značek
                         ProductCode = Trim(itm.SubItems("objprefix").Value & "") & Trim(itm.SubItems("objcislo").Value & "")
                         BrandName = Trim(itm.SubItems("objvyrobce").Value & "")
