@@ -567,9 +567,9 @@ Public Class ImportDokladyMP
                                 End If
 
                                 Me.txtResult.AppendText(("Import položky : č. " & CStr(i)) & " " & recordItem.MotoneNumber & IIf(IDZbozi = -1, " Položka nenalezena v převodníku MiniCROSS", "") & Chr(13) & Chr(10))
-                                ' Quantity is multiplied by UnitPerPackage and both prices are
-                                ' divided by it. For 2 packs of 10 at 50, the quantity is 20 and
-                                ' the unit price is 5.
+                                ' Quantity is multiplied by UnitPerPackage and the unit price is
+                                ' divided by it, so the line total stays. For 2 packs of 10 at 50,
+                                ' the quantity is 20 and the unit price is 5.
                                 Doklad.CreateItem(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, _
                                                 newIDDoklad, _
                                                 Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.MnozstvoveZmeny_CenaPoJednotkach, _
@@ -581,7 +581,7 @@ Public Class ImportDokladyMP
                                                 recordItem.Nazev, _
                                                 recordItem.Prefix, _
                                                 tmpCenaJednotkova / itemRes.UnitPerPackage, _
-                                                tmpCenaCelkem / itemRes.UnitPerPackage, _
+                                                tmpCenaCelkem, _
                                                 0, _
                                                 0, _
                                                 0, _
