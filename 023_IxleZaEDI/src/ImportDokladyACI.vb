@@ -535,7 +535,7 @@ Public Class ImportDokladyACI
                                                               itm.StiName,
                                                               "",
                                                               zcCena / Mapovani.UnitPerPackage,
-                                                              CC / Mapovani.UnitPerPackage,
+                                                              CC,
                                                               0,
                                                               0,
                                                               0,
