@@ -459,10 +459,10 @@ Public Class ImportDokladyGALLENEX
                             End If
 
                             txtResult.AppendText("Import položky : č. " & CStr(li) & " " & poz.StiCode & IIf(Skupina = -1, " Položka nenalezena v převodníku MiniCROSS", "") & vbNewLine)
-                            ' Quantity is multiplied and both prices divided by UnitPerPackage, so
+                            ' Quantity is multiplied and the unit price divided by UnitPerPackage, so
                             ' the line total is unchanged. Example: 2 packs at 50 with 10 per pack
                             ' become 20 units at 5.
-                            Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDVystavene, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.jen_x, ChkBezDPH.Checked, CDbl(nm_Kurz.Value), FValue * itemMinicross.UnitPerPackage, Skupina, poz.StiCode, poz.StiName, "", ZValue / itemMinicross.UnitPerPackage, BValue / itemMinicross.UnitPerPackage, 0, 0, 0, "", True)
+                            Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDVystavene, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.jen_x, ChkBezDPH.Checked, CDbl(nm_Kurz.Value), FValue * itemMinicross.UnitPerPackage, Skupina, poz.StiCode, poz.StiName, "", ZValue / itemMinicross.UnitPerPackage, BValue, 0, 0, 0, "", True)
                             li += 1
                         Next
                         txtResult.AppendText("--------------------------------------------------------------------------------------------------------------------------------" & vbNewLine)
