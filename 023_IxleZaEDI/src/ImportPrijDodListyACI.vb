@@ -459,12 +459,12 @@ Public Class ImportPrijDodListyACI
 
                                 txtResult.AppendText("Import položky : č. " & Cislovani & " " & ItemW.StiCode & IIf(iSkupina = -1, " Položka nenalezena v převodníku MiniCROSS", "") & vbCrLf)
 
-                                ' Quantity is multiplied by UnitPerPackage and both prices are
-                                ' divided by it. For example, 4 packages of 6 at 13.75 give 24
-                                ' units at about 2.2917. A UnitPerPackage of 0 makes the prices
-                                ' infinite instead of raising an error.
+                                ' Quantity is multiplied by UnitPerPackage and the unit price is
+                                ' divided by it, so the line total stays. For example, 4 packages
+                                ' of 6 at 13.75 give 24 units at about 2.2917. A UnitPerPackage of
+                                ' 0 makes the unit price infinite instead of raising an error.
                                 Prijate.Doklad.CreateItem(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, i, Prijate.Enums.TypZobrazeniPolozek.Cena_s_DPH, ChkBezDPH.Checked, _
-                                CDbl(nm_Kurz.Value), xSumary * item2.UnitPerPackage, iSkupina, ItemW.StiCode, ItemW.StiName, "", xCenaBezDPH / item2.UnitPerPackage, xCenaZahSDPH / item2.UnitPerPackage, 0, 0, 0, "", True)
+                                CDbl(nm_Kurz.Value), xSumary * item2.UnitPerPackage, iSkupina, ItemW.StiCode, ItemW.StiName, "", xCenaBezDPH / item2.UnitPerPackage, xCenaZahSDPH, 0, 0, 0, "", True)
 
                                 Cislovani += 1
                             Next
