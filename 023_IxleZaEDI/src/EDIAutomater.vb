@@ -434,12 +434,12 @@ Partial Public Class PCL
                         lCena = Math.Round(lCena, 2)
                         lCelkemPoSlevach = Math.Round(lCelkemPoSlevach, 2)
 
-                        ' Quantity is converted from supplier packages to pieces, and both prices
-                        ' are divided by the same factor, so the line total stays the same. Two
+                        ' Quantity is converted from supplier packages to pieces, and the unit price
+                        ' is divided by the same factor, so the line total stays the same. Two
                         ' packages with UnitPerPackage 10 at 55.00 become 20 pieces at 5.50.
                         ' UnitPerPackage must be non-zero, because dividing a Double by 0 yields
                         ' Infinity or NaN instead of an exception.
-                        Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CSI, DadList, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Multi, _JePlatceDPH, ER.exRateBuy, lQty * _MJMn, pIDCustom, lSkupina, tDL.Text, tDL.Mark, lCena / _MJMn, lCelkemPoSlevach / _MJMn, 0, 0, 0, "", True)
+                        Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CSI, DadList, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Multi, _JePlatceDPH, ER.exRateBuy, lQty * _MJMn, pIDCustom, lSkupina, tDL.Text, tDL.Mark, lCena / _MJMn, lCelkemPoSlevach, 0, 0, 0, "", True)
                         Poradi += 1
                     Next
 
@@ -1078,7 +1078,6 @@ Partial Public Class PCL
                         If mi.Valid AndAlso mi.UnitPerPackage <> 1 And mi.UnitPerPackage > 0 Then
                             Mnozstvi = Mnozstvi * mi.UnitPerPackage
                             Cena_Mj = Cena_Mj / mi.UnitPerPackage
-                            Cena_Celkem = Cena_Celkem / mi.UnitPerPackage
                         End If
 
                         Polozka = Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CSI, dListID, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Multi, platceDPH, doKurz, Mnozstvi, IDProduktSkupina, kod, pNazev, "", Cena_Mj, Cena_Celkem, 0, 0, 0, "", True)
@@ -1787,10 +1786,10 @@ Partial Public Class PCL
                                                 iProtocol &= "INFORMACE: Položka dodacího listu je nyní propojena s dokladem." & vbNewLine
                                             End If
                                         Else
-                                            Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CSI, facList, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.JednoZobrazeni, _JePlatceDPH, ER.exRateBuy, lQty * _MJMn, PID, lSkupina, .Text, .Mark, Cena / _MJMn, Castka / _MJMn, 0, 0, 0, "", True)
+                                            Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CSI, facList, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.JednoZobrazeni, _JePlatceDPH, ER.exRateBuy, lQty * _MJMn, PID, lSkupina, .Text, .Mark, Cena / _MJMn, Castka, 0, 0, 0, "", True)
                                         End If
                                     Else
-                                        Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CSI, facList, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.JednoZobrazeni, _JePlatceDPH, ER.exRateBuy, lQty * _MJMn, PID, lSkupina, .Text, .Mark, Cena / _MJMn, Castka / _MJMn, 0, 0, 0, "", True)
+                                        Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CSI, facList, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.JednoZobrazeni, _JePlatceDPH, ER.exRateBuy, lQty * _MJMn, PID, lSkupina, .Text, .Mark, Cena / _MJMn, Castka, 0, 0, 0, "", True)
                                     End If
                             End Select
 
@@ -2028,7 +2027,7 @@ Partial Public Class PCL
                         lCena = Math.Round(lCena, 2)
                         lCelkemPoSlevach = Math.Round(lCelkemPoSlevach, 2)
 
-                        Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CSI, DadList, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Multi, _JePlatceDPH, ER.exRateBuy, lQty * _MJMn, pIDCustom, lSkupina, tdl.Text, tdl.Mark, lCena / _MJMn, lCelkemPoSlevach / _MJMn, 0, 0, 0, "", True)
+                        Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CSI, DadList, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Multi, _JePlatceDPH, ER.exRateBuy, lQty * _MJMn, pIDCustom, lSkupina, tdl.Text, tdl.Mark, lCena / _MJMn, lCelkemPoSlevach, 0, 0, 0, "", True)
                         Poradi += 1
                     Next
 
