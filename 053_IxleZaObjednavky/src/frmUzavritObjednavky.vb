@@ -342,7 +342,6 @@ Public Class frmUzavritObjednavky
                     'změna ČJ
                     Unit *= PriceListItem.UnitPerPackage
                     CenaBezDPH /= PriceListItem.UnitPerPackage
-                    CenaCelkemBezDPH /= PriceListItem.UnitPerPackage
                 End If
 
                 IDPolDL = Prijate.Doklad.CreateItem(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDDoklad, Prijate.Enums.TypZobrazeniPolozek.NotDefined, ChkBezDPH.Checked, nm_Kurz.Value, Unit, IDGroup, IDGroupCode, Name, "", CenaBezDPH, CenaCelkemBezDPH, 0, 0, 0, "", True)
