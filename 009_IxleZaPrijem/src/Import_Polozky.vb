@@ -469,10 +469,10 @@ Public Class Import_Polozky
                         dNakupMJVal *= (1 + Me.nmNavyseni.Value / 100)
                         dNakupCelkemVal = dNakupMJVal * dPocet
                     End If
-                    ' Converts packages to units: the quantity is multiplied and each amount
+                    ' Converts packages to units: the quantity is multiplied and each unit amount
                     ' divided by UnitPerPackage. For example, 3 packages of 10 at 50 per package
-                    ' become 30 units at 5. The discount percentage is passed unchanged.
-                    Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, iIDDoklad, iTypZobrazeni, iBezDPH, iKurz, dPocet * MinicrossItem.UnitPerPackage, MinicrossItem.IDSkupina, sNazevPolozkyDodavatele, MinicrossItem.NazevPolozkyDodavatele, sZnacka, dNakupMJVal / MinicrossItem.UnitPerPackage, dNakupCelkemVal / MinicrossItem.UnitPerPackage, dSlevaProc, dSlevaCastec1 / MinicrossItem.UnitPerPackage, dSlevaCastec2 / MinicrossItem.UnitPerPackage, sPoznamka, True)
+                    ' become 30 units at 5. The totals and the discount percentage are passed unchanged.
+                    Core.NETCore.Doklady.Prijate.Doklad.CreateItem(CurrentConnection.mdCurrent.GetCurrentSessionInfo, iIDDoklad, iTypZobrazeni, iBezDPH, iKurz, dPocet * MinicrossItem.UnitPerPackage, MinicrossItem.IDSkupina, sNazevPolozkyDodavatele, MinicrossItem.NazevPolozkyDodavatele, sZnacka, dNakupMJVal / MinicrossItem.UnitPerPackage, dNakupCelkemVal, dSlevaProc, dSlevaCastec1 / MinicrossItem.UnitPerPackage, dSlevaCastec2, sPoznamka, True)
 
                 ElseIf Me.optSystemNumber.Checked Then
                     iIDSkupina = Core.NETCore.Produkty.Skupina.GetID(sNazevPolozkyDodavatele, sZnacka, chkHledatPodobne.Checked)
