@@ -683,25 +683,15 @@ Public Class ImportDokladyACI
                 xmlDocSetup.XmlResolver = Nothing
                 xmlDocSetup.InnerXml = xmlConfig
 
-                ' Each attribute is read in its own Try, so one missing attribute does not stop
-                ' the others. A missing attribute leaves the value from an earlier load, or
-                ' Nothing.
-                Try
-                    Login = xmlDocSetup.SelectSingleNode("Configuration").Attributes("AciLogin").Value
-                Catch
-
-                End Try
-
-                Try
-                    Password = xmlDocSetup.SelectSingleNode("Configuration").Attributes("AciPassword").Value
-                Catch
-
-                End Try
+                ' A missing login or password ends the load with the message below. A missing
+                ' DeliveryAdress leaves none, so only documents without a customer id are listed.
+                Login = xmlDocSetup.SelectSingleNode("Configuration").Attributes("AciLogin").Value
+                Password = xmlDocSetup.SelectSingleNode("Configuration").Attributes("AciPassword").Value
 
                 Try
                     DeliveryAdress = xmlDocSetup.SelectSingleNode("Configuration").Attributes("DeliveryAdress").Value.Split(";"c)
                 Catch
-
+                    DeliveryAdress = New String() {}
                 End Try
 
             End If
