@@ -587,18 +587,10 @@ Public Class ImportDokladyGALLENEX
                 XmlConfig.XmlResolver = Nothing
                 XmlConfig.InnerXml = Configuration
                 Dim XmlNode As Xml.XmlNode
-                ' Each credential is read in its own Try, so a missing attribute leaves that field
-                ' at its previous value without blocking the other one.
-                Try
-                    XmlNode = XmlConfig.SelectSingleNode("Configuration")
-                    Login = XmlNode.Attributes("GallenexLogin").Value
-                Catch ex As Exception
-                End Try
-                Try
-                    XmlNode = XmlConfig.SelectSingleNode("Configuration")
-                    Password = XmlNode.Attributes("GallenexPassword").Value
-                Catch ex As Exception
-                End Try
+                ' A missing credential ends the load with the message below.
+                XmlNode = XmlConfig.SelectSingleNode("Configuration")
+                Login = XmlNode.Attributes("GallenexLogin").Value
+                Password = XmlNode.Attributes("GallenexPassword").Value
             End If
 
             FillInvoicesFromWebService()
