@@ -127,18 +127,9 @@ Public Class ImportDokladyMP
             If tmpXML.Length > 0 Then
                 Dim doc = New XmlDocument
                 doc.InnerXml = tmpXML
-                ' A missing attribute is ignored here; the service calls below then run with the
-                ' old value or Nothing.
-                Try
-                    fiks = doc.SelectSingleNode("Configuration").Attributes("fiks").Value
-                Catch ex As Exception
-
-                End Try
-                Try
-                    nr_kontrahenta_motonet = doc.SelectSingleNode("Configuration").Attributes("nr_kontrahenta_motonet").Value
-                Catch ex As Exception
-
-                End Try
+                ' A missing attribute ends the load with the message below.
+                fiks = doc.SelectSingleNode("Configuration").Attributes("fiks").Value
+                nr_kontrahenta_motonet = doc.SelectSingleNode("Configuration").Attributes("nr_kontrahenta_motonet").Value
             End If
             FillInvoicesFromWebService()
         Catch ex As Exception
