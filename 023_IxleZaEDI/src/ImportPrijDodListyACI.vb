@@ -583,22 +583,16 @@ Public Class ImportPrijDodListyACI
         Try
             vWSConf = Dodavatel.Dodavatel.OnlineWSConfiguration(Me.iIDPartner, CInt(CboStredisko.SelectedItem.DataValue))
             ' An empty configuration leaves Login, Password and DeliveryAdress as they were
-            ' before. Each attribute is read on its own, so one missing attribute does not stop
-            ' the others being read.
+            ' before. A missing login or password ends the load with the message below; a
+            ' missing DeliveryAdress leaves none, so only notes without a customer id are listed.
             If vWSConf.Length > 0 Then
                 CurWsConfig = New Xml.XmlDocument
                 ' No resolver is set, so DTDs and external entities in the configuration string
                 ' are not fetched while it is parsed.
                 CurWsConfig.XmlResolver = Nothing
                 CurWsConfig.InnerXml = vWSConf
-                Try
-                    Login = CurWsConfig.SelectSingleNode("Configuration").Attributes("AciLogin").Value
-                Catch
-                End Try
-                Try
-                    Password = CurWsConfig.SelectSingleNode("Configuration").Attributes("AciPassword").Value
-                Catch
-                End Try
+                Login = CurWsConfig.SelectSingleNode("Configuration").Attributes("AciLogin").Value
+                Password = CurWsConfig.SelectSingleNode("Configuration").Attributes("AciPassword").Value
                 Try
                     ' The value is split on ';'. For example, "12;34" gives "12" and "34".
                     Me.DeliveryAdress = CurWsConfig.SelectSingleNode("Configuration").Attributes("DeliveryAdress").Value.Split(";"c)
