@@ -694,10 +694,11 @@ Public Class ImportPrijDodListyPolcar
                 adresaXmlDocument.XmlResolver = Nothing
                 adresaXmlDocument.InnerXml = configuration
 
-                ' Each attribute is read in its own Try. A missing attribute leaves its field at
-                ' the previous value, or Nothing on the first load.
-                Try : PolcarLogin = adresaXmlDocument.SelectSingleNode("Configuration").Attributes("PolcarLogin").Value : Catch : End Try
-                Try : PolcarPassword = adresaXmlDocument.SelectSingleNode("Configuration").Attributes("PolcarPassword").Value : Catch : End Try
+                ' A missing login or password ends the load with the message below. Every other
+                ' attribute is read in its own Try, and a missing one leaves its field at the
+                ' previous value, or Nothing on the first load.
+                PolcarLogin = adresaXmlDocument.SelectSingleNode("Configuration").Attributes("PolcarLogin").Value
+                PolcarPassword = adresaXmlDocument.SelectSingleNode("Configuration").Attributes("PolcarPassword").Value
 
                 Try : PolcarWZCustomerNumber = adresaXmlDocument.SelectSingleNode("Configuration").Attributes("PolcarWZCustomerNumber").Value : Catch : End Try
                 Try : PolcarWZDistributorCode = adresaXmlDocument.SelectSingleNode("Configuration").Attributes("PolcarWZDistributorCode").Value : Catch : End Try
