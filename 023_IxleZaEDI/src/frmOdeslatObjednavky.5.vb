@@ -98,18 +98,10 @@ Partial Public Class frmOdeslatObjednavky
                         ' the XML is parsed.
                         x.XmlResolver = Nothing
                         x.InnerXml = wConf
-                        Try
-                            ' Each attribute is read in its own Try. A missing attribute makes
-                            ' Attributes(...) return Nothing, and the resulting exception is
-                            ' swallowed. That field keeps its old value and the other reads still
-                            ' run.
-                            Me.Login = x.SelectSingleNode("Configuration").Attributes("AciLogin").Value()
-                        Catch
-                        End Try
-                        Try
-                            Me.Password = x.SelectSingleNode("Configuration").Attributes("AciPassword").Value()
-                        Catch
-                        End Try
+                        ' A missing login or password throws, and the check ends with the message
+                        ' below. A missing DeliveryAdressForOrder is swallowed and keeps its old value.
+                        Me.Login = x.SelectSingleNode("Configuration").Attributes("AciLogin").Value()
+                        Me.Password = x.SelectSingleNode("Configuration").Attributes("AciPassword").Value()
                         Try
                             Me.DeliveryAdressForOrder = x.SelectSingleNode("Configuration").Attributes("DeliveryAdressForOrder").Value()
                         Catch
@@ -287,14 +279,8 @@ Partial Public Class frmOdeslatObjednavky
                         Dim x As XmlDocument = New XmlDocument()
                         x.XmlResolver = Nothing
                         x.InnerXml = wConf
-                        Try
-                            Me.Login = x.SelectSingleNode("Configuration").Attributes("GallenexLogin").Value()
-                        Catch
-                        End Try
-                        Try
-                            Me.Password = x.SelectSingleNode("Configuration").Attributes("GallenexPassword").Value()
-                        Catch
-                        End Try
+                        Me.Login = x.SelectSingleNode("Configuration").Attributes("GallenexLogin").Value()
+                        Me.Password = x.SelectSingleNode("Configuration").Attributes("GallenexPassword").Value()
                     End If
 
                     Me.AsyncTester.ReportProgress(0, Format(Now, "dd.MM.yyyy HH:mm:ss") & " Připojování ke službe: " & Me.EDILogin.URL & vbNewLine)
@@ -387,22 +373,17 @@ Partial Public Class frmOdeslatObjednavky
 
                 Try
                     ' Polcar configuration fills login, password, branch, language, distributor,
-                    ' customer number and shipping address code. Each is read in its own Try, so a
-                    ' missing attribute keeps the old value.
+                    ' customer number and shipping address code. A missing login or password ends the
+                    ' check with the message below; any other is read in its own Try and keeps its old
+                    ' value when missing.
                     Dim wConf As String = Dodavatel.OnlineWSConfiguration(Me.iIDSupplier, CboStredisko.SelectedItem.DataValue)
                     If wConf.Length > 0 Then
                         'Načtení konfigurace  služby dodavatele Polcar
                         Dim x As XmlDocument = New XmlDocument()
                         x.XmlResolver = Nothing
                         x.InnerXml = wConf
-                        Try
-                            Me.Login = x.SelectSingleNode("Configuration").Attributes("PolcarLogin").Value()
-                        Catch
-                        End Try
-                        Try
-                            Me.Password = x.SelectSingleNode("Configuration").Attributes("PolcarPassword").Value()
-                        Catch
-                        End Try
+                        Me.Login = x.SelectSingleNode("Configuration").Attributes("PolcarLogin").Value()
+                        Me.Password = x.SelectSingleNode("Configuration").Attributes("PolcarPassword").Value()
                         Try
                             BranchID = x.SelectSingleNode("Configuration").Attributes("PolcarBranchID").Value()
                         Catch
