@@ -207,6 +207,8 @@ Public Class EDIDodavateleTests
         End Using
 
         Assert.Equal({Tuple.Create(Product, 20.0)}, Items("EDIONLINE-FA1"))
+        ' The line keeps its total: 20 pcs at 50.
+        Assert.Equal(1000.0, CDbl(Value("SELECT p.Cena_Celkem_Cizi FROM DOKLADY_Polozky p JOIN DOKLADY d ON d.ID=p.ID_Doklad WHERE d.ID_Kontakt=@ID AND d.Cislo_Dokladu='EDIONLINE-FA1'", Supplier)))
         Assert.Equal({Tuple.Create(Product, -10.0)}, Items("EDIONLINE-DB1"))
         Assert.Equal(1, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-FA1'", Supplier)))
         Assert.Equal(8, CInt(Value("SELECT ID_DruhDokladu FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu='EDIONLINE-DB1'", Supplier)))

@@ -78,11 +78,16 @@ Public Class EDITests
 
     ''' <summary>A Money S4 payments file: one invoice element per (symbol, total paid).</summary>
     Private Function MoneyS4File(ParamArray Payments() As Tuple(Of String, String)) As String
+        Return MoneyS4File("CZK", Payments)
+    End Function
+
+    ''' <summary>A Money S4 payments file of payments in the currency Mena.</summary>
+    Private Function MoneyS4File(Mena As String, ParamArray Payments() As Tuple(Of String, String)) As String
         Dim f = TempFile(".xml")
         Dim x As New XElement("S5Data", New XElement("FakturaVydanaList",
             Payments.Select(Function(p) New XElement("FakturaVydana",
                 New XElement("VariabilniSymbol", p.Item1), New XElement("Uhrady", p.Item2),
-                New XElement("Mena", New XElement("Kod", "CZK")), New XElement("DatumUhrady", "2026-12-15")))))
+                New XElement("Mena", New XElement("Kod", Mena)), New XElement("DatumUhrady", "2026-12-15")))))
         x.Save(f)
         Return f
     End Function
@@ -148,6 +153,16 @@ Public Class EDITests
         ' The same file again: the invoice is paid, nothing more is booked.
         Import(FileName)
         Assert.Equal(2, CInt(Value("SELECT count(*) FROM DOKLADY_Uhrady WHERE ID_Doklad=@ID", ID)))
+    End Sub
+
+    ''' <summary>A payment in the foreign currency of an invoice (EUR 100 at 25) is booked in that currency: 2 500 in ours.</summary>
+    <Fact>
+    Public Sub ImportFromOtherIS_APaymentInTheInvoicesForeignCurrencyIsBookedAtItsRate()
+        Dim ID = Invoice("EDITEST13", "99000013", 2500, New Date(2026, 12, 1))
+        Value("UPDATE DOKLADY SET ID_Mena_Cizi=2, Castka_Cizi=100, Kurz=25 WHERE ID=@ID", ID)
+        Import(MoneyS4File("EUR", Tuple.Create("99000013", "100.00")))
+        Assert.Equal(2500.0, Paid(ID))
+        Assert.Equal(100.0, CDbl(Value("SELECT sum(Castka_Cizi) FROM DOKLADY_Uhrady WHERE ID_Doklad=@ID", ID)))
     End Sub
 
     <Fact>
