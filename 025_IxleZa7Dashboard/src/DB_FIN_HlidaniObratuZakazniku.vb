@@ -397,8 +397,8 @@ Public Class DB_FIN_HlidaniObratuZakazniku
 
             End With
 
-            ' Band 1 holds the customer rows; it shows no payment-days, margin or efficiency
-            ' columns even when those options are on.
+            ' Band 1 holds the customer rows; its payment-days, margin and efficiency columns follow
+            ' their options as in the flat layout.
             With e.Layout.Bands(1)
                 .Override.AllowRowFiltering = Infragistics.Win.DefaultableBoolean.False
                 .ColHeaderLines = 1
@@ -472,6 +472,12 @@ Public Class DB_FIN_HlidaniObratuZakazniku
                     .Header.Caption = "Obchodník"
                     .Hidden = IIf(PO.ViewSaleRepresentant = True, False, True)
                 End With
+
+                .Columns("CustomerPaymentDays").Hidden = IIf(PO.CustomerPaymentDays = True, False, True)
+                .Columns("MarginCurrent").Hidden = IIf(PO.MarginCurrent = True, False, True)
+                .Columns("MarginAvgReference").Hidden = IIf(PO.MarginAvgReference = True, False, True)
+                .Columns("MarginCurrentPercent").Hidden = IIf(PO.MarginCurrentPercent = True, False, True)
+                .Columns("Efficiency").Hidden = IIf(PO.Efficiency = True, False, True)
                 e.Layout.Override.CellAppearance.FontData.SizeInPoints = PO.FontSize
 
             End With
