@@ -125,8 +125,7 @@ Public Class DB_FIN_HlidaniObratuZakazniku_Obchodnik
             End Select
         Next
         ' Both tables are always filled. The region table is used only when grouping by region.
-        ' InitializeLayout reads GroupByRegion again and must pick the layout matching the shape
-        ' returned here.
+        ' InitializeLayout picks its layout from the bands of the shape returned here.
         If PO.GroupByRegion = False Then
             e.Result = dt
         Else
@@ -162,7 +161,7 @@ Public Class DB_FIN_HlidaniObratuZakazniku_Obchodnik
         ' All columns stretch to the grid width. StateImg is locked to 25 pixels so it stays a
         ' fixed icon column.
         e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
-        If PO.GroupByRegion = False Then
+        If e.Layout.Bands.Count < 2 Then
             ' Ungrouped: the only band is the customer table.
             With e.Layout.Bands(0)
                 .Override.AllowRowFiltering = Infragistics.Win.DefaultableBoolean.False
@@ -313,7 +312,7 @@ Public Class DB_FIN_HlidaniObratuZakazniku_Obchodnik
                 e.Layout.Override.CellAppearance.FontData.SizeInPoints = PO.FontSize
             End With
             ' Band 1 is the customer table under each region. In this layout the payment, margin
-            ' and efficiency columns get no caption, format or visibility settings.
+            ' and efficiency columns get only their visibility settings.
             With e.Layout.Bands(1)
                 .Override.AllowRowFiltering = Infragistics.Win.DefaultableBoolean.False
                 .ColHeaderLines = 1
@@ -369,6 +368,11 @@ Public Class DB_FIN_HlidaniObratuZakazniku_Obchodnik
                     .Header.Caption = "Obchodník"
                     .Hidden = IIf(PO.ViewSaleRepresentant, False, True)
                 End With
+                .Columns("CustomerPaymentDays").Hidden = IIf(PO.CustomerPaymentDays, False, True)
+                .Columns("MarginCurrent").Hidden = IIf(PO.MarginCurrent, False, True)
+                .Columns("MarginAvgReference").Hidden = IIf(PO.MarginAvgReference, False, True)
+                .Columns("MarginCurrentPercent").Hidden = IIf(PO.MarginCurrentPercent, False, True)
+                .Columns("Efficiency").Hidden = IIf(PO.Efficiency, False, True)
 
                 e.Layout.Override.CellAppearance.FontData.SizeInPoints = PO.FontSize
             End With
