@@ -184,7 +184,7 @@ Public Class DB_FIN_GPH_Mesic_ObratPlan_Strediska
         End Sub
         Public Overrides Sub OnLoadCustom()
             MonthsBack = GetValueInteger("MonthsBack", 0)
-            ChartType = GetValueInteger("ChartType", 0)
+            ChartType = GetValueInteger("ChartType", 20)
             BranchGroupMode = GetValueInteger("BranchGroupMode", CompanyBussinesInfo.BranchGroupMode.BusArea)
             ShowProfit = GetValueBoolean("ShowProfit", False)
             FontSize = GetValueInteger("FontSize", 10)
