@@ -63,11 +63,11 @@ Partial Public Class DB_FIN_Obdobi_ObratZnacky_Celkovy_Prodejce
         ' picked by MonthsBack.
         Select Case PO.PeriodType
             Case PeriodSelectionType.Date
-                C = New CompanyBussinesInfo(PO.DateFrom, PO.DateTo, CompanyBussinesInfo.TurnoverTypes.Invoiced)
+                C = New CompanyBussinesInfo(PO.DateFrom, PO.DateTo, PO.ViewTurnoverBy)
             Case PeriodSelectionType.Months
-                C = New CompanyBussinesInfo(CurrentYear, CurrentMonth, CompanyBussinesInfo.TurnoverTypes.Invoiced)
+                C = New CompanyBussinesInfo(CurrentYear, CurrentMonth, PO.ViewTurnoverBy)
             Case Else
-                C = New CompanyBussinesInfo(CurrentYear, CurrentMonth, CompanyBussinesInfo.TurnoverTypes.Invoiced)
+                C = New CompanyBussinesInfo(CurrentYear, CurrentMonth, PO.ViewTurnoverBy)
         End Select
 
         ' Til is a SortedList, so keys come out ascending. Each key is used as a salesman ID
