@@ -32,9 +32,9 @@ Public Class DashboardTests
         Value("DELETE FROM BI_MonthPlan WHERE ID>@ID", LastPlan)
     End Sub
 
-    ''' <summary>Opens the dashboard as MainFormV9's RunModuleInternal does and waits for the tile's rows.</summary>
-    Private Shared Function OpenTile(PaneKey As String, ByRef Grd As UltraGrid) As Form
-        Value("INSERT INTO UZIVATELE_DashboardPanes (ID_Uzivatel, PaneKey, PaneColumns, PaneHeight, PaneVisible, PaneIndex, PosX, PosY, XMLConfig) VALUES (1, '" & PaneKey & "', 2, 300, 1, 0, 0, 0, '')")
+    ''' <summary>Opens the dashboard as MainFormV9's RunModuleInternal does and waits for the tile's rows (Config: the tile's saved options).</summary>
+    Private Shared Function OpenTile(PaneKey As String, ByRef Grd As UltraGrid, Optional Config As String = "") As Form
+        Value("INSERT INTO UZIVATELE_DashboardPanes (ID_Uzivatel, PaneKey, PaneColumns, PaneHeight, PaneVisible, PaneIndex, PosX, PosY, XMLConfig) VALUES (1, '" & PaneKey & "', 2, 300, 1, 0, 0, 0, '" & Config & "')")
         Dim F As New IxleZa._7.Dashboard.Dashboard
         F.ModuleKey = "MAIN_DASHBOARD"
         F.Show()
@@ -76,6 +76,15 @@ Public Class DashboardTests
             Assert.True(IsDBNull(Zbozi.Cells("PlanObrat").Value))
             Assert.True(IsDBNull(Zbozi.Cells("PlneniObrat").Value))
             Assert.True(IsDBNull(Zbozi.Cells("ObratPredpoklad").Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MAIN_DASHBOARD_BrandTurnoverFollowsTheChosenTurnoverType()
+        ' Services (1) chosen in the tile's options: of this month's document only the service of 200 counts.
+        Dim Grd As UltraGrid = Nothing
+        Using F = OpenTile("FIN_Obdobi_ObratZnacky_Celkovy", Grd, "ViewTurnoverBy_|_1###")
+            Assert.Equal(200D, CDec(Grd.Rows(0).Cells("Obrat").Value))
         End Using
     End Sub
 
