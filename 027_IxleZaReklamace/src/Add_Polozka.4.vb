@@ -281,7 +281,7 @@ Partial Public Class Add_Polozka
         optDOD_Neuznano.Enabled = chkDOD_Posouzeni.Checked
         optDOD_Uznano.Enabled = chkDOD_Posouzeni.Checked
 
-        cboDOD_IDDuvodNeuznani.Enabled = chkDOD_Posouzeni.Checked
+        cboDOD_IDDuvodNeuznani.Enabled = chkDOD_Posouzeni.Checked AndAlso optDOD_Neuznano.Checked
 
         dtDOD_Likvidace.Enabled = chkDOD_Likvidace.Checked
 
