@@ -88,7 +88,7 @@ Public Class Res_Oprava : Inherits Ixleza.Controls.IForm
     Private Sub BtnCisOdeslani_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCisOdeslani.Click
         Dim i As Core.CoreOld.structure_CntrResponse
 
-        i = Core.Ciselniky.Ciselnik.GetCiselnik(10, Val(Me.CboZpusobOdeslani.SelectedItem.DataValue), Nothing, "")
+        i = Core.Ciselniky.Ciselnik.GetCiselnik(10, If(Me.CboZpusobOdeslani.SelectedItem Is Nothing, 0, Val(Me.CboZpusobOdeslani.SelectedItem.DataValue)), Nothing, "")
         ' An ID of -1 means nothing was chosen, so the list is left as it is. Otherwise it is
         ' refilled with the returned ID selected.
         If i.cn_ID <> -1 Then

@@ -45,7 +45,7 @@ Public Class Res_Vraceni
     End Sub
     Private Sub BtnCisOdeslani_Click(sender As System.Object, e As System.EventArgs) Handles BtnCisOdeslani.Click
         Dim res As Core.CoreOld.structure_CntrResponse
-        res = Core.Ciselniky.Ciselnik.GetCiselnik(10, Val(CboZpusobOdeslani.SelectedItem.DataValue), Nothing, "")
+        res = Core.Ciselniky.Ciselnik.GetCiselnik(10, If(CboZpusobOdeslani.SelectedItem Is Nothing, 0, Val(CboZpusobOdeslani.SelectedItem.DataValue)), Nothing, "")
         ' A cn_ID of -1 leaves the list and selection as they are. Otherwise the list is reloaded
         ' and the returned ID selected.
         If res.cn_ID <> -1 Then
