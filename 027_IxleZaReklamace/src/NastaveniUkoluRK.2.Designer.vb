@@ -232,7 +232,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Dobropis_Proplaceni.Location = New System.Drawing.Point(622, 112)
         Me.NM_Dobropis_Proplaceni.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Dobropis_Proplaceni.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Dobropis_Proplaceni.MaskInput = "nn"
+        Me.NM_Dobropis_Proplaceni.MaskInput = "nnn"
         Me.NM_Dobropis_Proplaceni.MaxValue = 365
         Me.NM_Dobropis_Proplaceni.MinValue = 0
         Me.NM_Dobropis_Proplaceni.Name = "NM_Dobropis_Proplaceni"
@@ -250,7 +250,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Dobropis_Prijeti.Location = New System.Drawing.Point(622, 88)
         Me.NM_Dobropis_Prijeti.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Dobropis_Prijeti.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Dobropis_Prijeti.MaskInput = "nn"
+        Me.NM_Dobropis_Prijeti.MaskInput = "nnn"
         Me.NM_Dobropis_Prijeti.MaxValue = 365
         Me.NM_Dobropis_Prijeti.MinValue = 0
         Me.NM_Dobropis_Prijeti.Name = "NM_Dobropis_Prijeti"
@@ -268,7 +268,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Dobropis_Odeslani.Location = New System.Drawing.Point(622, 64)
         Me.NM_Dobropis_Odeslani.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Dobropis_Odeslani.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Dobropis_Odeslani.MaskInput = "nn"
+        Me.NM_Dobropis_Odeslani.MaskInput = "nnn"
         Me.NM_Dobropis_Odeslani.MaxValue = 365
         Me.NM_Dobropis_Odeslani.MinValue = 0
         Me.NM_Dobropis_Odeslani.Name = "NM_Dobropis_Odeslani"
@@ -490,7 +490,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Dobropis_Vystaveni.Location = New System.Drawing.Point(622, 40)
         Me.NM_Dobropis_Vystaveni.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Dobropis_Vystaveni.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Dobropis_Vystaveni.MaskInput = "nn"
+        Me.NM_Dobropis_Vystaveni.MaskInput = "nnn"
         Me.NM_Dobropis_Vystaveni.MaxValue = 365
         Me.NM_Dobropis_Vystaveni.MinValue = 0
         Me.NM_Dobropis_Vystaveni.Name = "NM_Dobropis_Vystaveni"
@@ -537,7 +537,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Oprava_OdeslaniZpet.Location = New System.Drawing.Point(622, 88)
         Me.NM_Oprava_OdeslaniZpet.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Oprava_OdeslaniZpet.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Oprava_OdeslaniZpet.MaskInput = "nn"
+        Me.NM_Oprava_OdeslaniZpet.MaskInput = "nnn"
         Me.NM_Oprava_OdeslaniZpet.MaxValue = 365
         Me.NM_Oprava_OdeslaniZpet.MinValue = 0
         Me.NM_Oprava_OdeslaniZpet.Name = "NM_Oprava_OdeslaniZpet"
@@ -555,7 +555,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Oprava_PrijetiOpravy.Location = New System.Drawing.Point(622, 64)
         Me.NM_Oprava_PrijetiOpravy.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Oprava_PrijetiOpravy.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Oprava_PrijetiOpravy.MaskInput = "nn"
+        Me.NM_Oprava_PrijetiOpravy.MaskInput = "nnn"
         Me.NM_Oprava_PrijetiOpravy.MaxValue = 365
         Me.NM_Oprava_PrijetiOpravy.MinValue = 0
         Me.NM_Oprava_PrijetiOpravy.Name = "NM_Oprava_PrijetiOpravy"
@@ -737,7 +737,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Oprava_OdeslaniOpravy.Location = New System.Drawing.Point(622, 40)
         Me.NM_Oprava_OdeslaniOpravy.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Oprava_OdeslaniOpravy.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Oprava_OdeslaniOpravy.MaskInput = "nn"
+        Me.NM_Oprava_OdeslaniOpravy.MaskInput = "nnn"
         Me.NM_Oprava_OdeslaniOpravy.MaxValue = 365
         Me.NM_Oprava_OdeslaniOpravy.MinValue = 0
         Me.NM_Oprava_OdeslaniOpravy.Name = "NM_Oprava_OdeslaniOpravy"
@@ -858,7 +858,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Vymena_Odeslani.Location = New System.Drawing.Point(622, 40)
         Me.NM_Vymena_Odeslani.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Vymena_Odeslani.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Vymena_Odeslani.MaskInput = "nn"
+        Me.NM_Vymena_Odeslani.MaskInput = "nnn"
         Me.NM_Vymena_Odeslani.MaxValue = 365
         Me.NM_Vymena_Odeslani.MinValue = 0
         Me.NM_Vymena_Odeslani.Name = "NM_Vymena_Odeslani"
@@ -979,7 +979,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Vraceni_Odeslani.Location = New System.Drawing.Point(622, 40)
         Me.NM_Vraceni_Odeslani.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Vraceni_Odeslani.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Vraceni_Odeslani.MaskInput = "nn"
+        Me.NM_Vraceni_Odeslani.MaskInput = "nnn"
         Me.NM_Vraceni_Odeslani.MaxValue = 365
         Me.NM_Vraceni_Odeslani.MinValue = 0
         Me.NM_Vraceni_Odeslani.Name = "NM_Vraceni_Odeslani"
@@ -1024,7 +1024,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Rozhodnuti.Location = New System.Drawing.Point(622, 88)
         Me.NM_Rozhodnuti.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Rozhodnuti.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Rozhodnuti.MaskInput = "nn"
+        Me.NM_Rozhodnuti.MaskInput = "nnn"
         Me.NM_Rozhodnuti.MaxValue = 365
         Me.NM_Rozhodnuti.MinValue = 0
         Me.NM_Rozhodnuti.Name = "NM_Rozhodnuti"
@@ -1042,7 +1042,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Posouzeni.Location = New System.Drawing.Point(622, 64)
         Me.NM_Posouzeni.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Posouzeni.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Posouzeni.MaskInput = "nn"
+        Me.NM_Posouzeni.MaskInput = "nnn"
         Me.NM_Posouzeni.MaxValue = 365
         Me.NM_Posouzeni.MinValue = 0
         Me.NM_Posouzeni.Name = "NM_Posouzeni"
@@ -1224,7 +1224,7 @@ Partial Class NastaveniUkoluRK
         Me.NM_Prijeti.Location = New System.Drawing.Point(622, 40)
         Me.NM_Prijeti.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
         Me.NM_Prijeti.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw
-        Me.NM_Prijeti.MaskInput = "nn"
+        Me.NM_Prijeti.MaskInput = "nnn"
         Me.NM_Prijeti.MaxValue = 365
         Me.NM_Prijeti.MinValue = 0
         Me.NM_Prijeti.Name = "NM_Prijeti"

@@ -209,7 +209,7 @@ Partial Class NastaveniUkoluZL
         Me.NM_Dobropis_Proplaceni.Location = New System.Drawing.Point(622, 112)
         Me.NM_Dobropis_Proplaceni.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
         Me.NM_Dobropis_Proplaceni.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
-        Me.NM_Dobropis_Proplaceni.MaskInput = "nn"
+        Me.NM_Dobropis_Proplaceni.MaskInput = "nnn"
         Me.NM_Dobropis_Proplaceni.MaxValue = 365
         Me.NM_Dobropis_Proplaceni.MinValue = 0
         Me.NM_Dobropis_Proplaceni.Name = "NM_Dobropis_Proplaceni"
@@ -227,7 +227,7 @@ Partial Class NastaveniUkoluZL
         Me.NM_Dobropis_Prijeti.Location = New System.Drawing.Point(622, 88)
         Me.NM_Dobropis_Prijeti.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
         Me.NM_Dobropis_Prijeti.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
-        Me.NM_Dobropis_Prijeti.MaskInput = "nn"
+        Me.NM_Dobropis_Prijeti.MaskInput = "nnn"
         Me.NM_Dobropis_Prijeti.MaxValue = 365
         Me.NM_Dobropis_Prijeti.MinValue = 0
         Me.NM_Dobropis_Prijeti.Name = "NM_Dobropis_Prijeti"
@@ -245,7 +245,7 @@ Partial Class NastaveniUkoluZL
         Me.NM_Dobropis_Odeslani.Location = New System.Drawing.Point(622, 64)
         Me.NM_Dobropis_Odeslani.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
         Me.NM_Dobropis_Odeslani.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
-        Me.NM_Dobropis_Odeslani.MaskInput = "nn"
+        Me.NM_Dobropis_Odeslani.MaskInput = "nnn"
         Me.NM_Dobropis_Odeslani.MaxValue = 365
         Me.NM_Dobropis_Odeslani.MinValue = 0
         Me.NM_Dobropis_Odeslani.Name = "NM_Dobropis_Odeslani"
@@ -467,7 +467,7 @@ Partial Class NastaveniUkoluZL
         Me.NM_Dobropis_Vystaveni.Location = New System.Drawing.Point(622, 40)
         Me.NM_Dobropis_Vystaveni.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
         Me.NM_Dobropis_Vystaveni.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
-        Me.NM_Dobropis_Vystaveni.MaskInput = "nn"
+        Me.NM_Dobropis_Vystaveni.MaskInput = "nnn"
         Me.NM_Dobropis_Vystaveni.MaxValue = 365
         Me.NM_Dobropis_Vystaveni.MinValue = 0
         Me.NM_Dobropis_Vystaveni.Name = "NM_Dobropis_Vystaveni"
@@ -534,7 +534,7 @@ Partial Class NastaveniUkoluZL
         Me.UltraNumericEditor1.Location = New System.Drawing.Point(618, 64)
         Me.UltraNumericEditor1.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
         Me.UltraNumericEditor1.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
-        Me.UltraNumericEditor1.MaskInput = "nn"
+        Me.UltraNumericEditor1.MaskInput = "nnn"
         Me.UltraNumericEditor1.MaxValue = 365
         Me.UltraNumericEditor1.MinValue = 0
         Me.UltraNumericEditor1.Name = "UltraNumericEditor1"
@@ -673,7 +673,7 @@ Partial Class NastaveniUkoluZL
         Me.NM_Vraceni_Odeslani.Location = New System.Drawing.Point(622, 40)
         Me.NM_Vraceni_Odeslani.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
         Me.NM_Vraceni_Odeslani.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
-        Me.NM_Vraceni_Odeslani.MaskInput = "nn"
+        Me.NM_Vraceni_Odeslani.MaskInput = "nnn"
         Me.NM_Vraceni_Odeslani.MaxValue = 365
         Me.NM_Vraceni_Odeslani.MinValue = 0
         Me.NM_Vraceni_Odeslani.Name = "NM_Vraceni_Odeslani"
@@ -718,7 +718,7 @@ Partial Class NastaveniUkoluZL
         Me.NM_Rozhodnuti.Location = New System.Drawing.Point(622, 88)
         Me.NM_Rozhodnuti.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
         Me.NM_Rozhodnuti.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
-        Me.NM_Rozhodnuti.MaskInput = "nn"
+        Me.NM_Rozhodnuti.MaskInput = "nnn"
         Me.NM_Rozhodnuti.MaxValue = 365
         Me.NM_Rozhodnuti.MinValue = 0
         Me.NM_Rozhodnuti.Name = "NM_Rozhodnuti"
@@ -736,7 +736,7 @@ Partial Class NastaveniUkoluZL
         Me.NM_Posouzeni.Location = New System.Drawing.Point(622, 64)
         Me.NM_Posouzeni.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
         Me.NM_Posouzeni.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
-        Me.NM_Posouzeni.MaskInput = "nn"
+        Me.NM_Posouzeni.MaskInput = "nnn"
         Me.NM_Posouzeni.MaxValue = 365
         Me.NM_Posouzeni.MinValue = 0
         Me.NM_Posouzeni.Name = "NM_Posouzeni"
@@ -918,7 +918,7 @@ Partial Class NastaveniUkoluZL
         Me.NM_Prijeti.Location = New System.Drawing.Point(622, 40)
         Me.NM_Prijeti.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
         Me.NM_Prijeti.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.IncludeLiterals
-        Me.NM_Prijeti.MaskInput = "nn"
+        Me.NM_Prijeti.MaskInput = "nnn"
         Me.NM_Prijeti.MaxValue = 365
         Me.NM_Prijeti.MinValue = 0
         Me.NM_Prijeti.Name = "NM_Prijeti"
