@@ -180,14 +180,18 @@ Public Class ReklamaceTests
     <Fact>
     Public Sub ReklamDodav_SeznamUkazujeDodavatele()
         Dim ID = Insert("REKLAMACE", "INSERT INTO REKLAMACE (Cislo, ID_Kontakt, ID_Produkt, ID_Stredisko, ID_Uzivatel, DT_Prijeti, Mnozstvi) VALUES (N'R027-1', " & Partner & ", " & Produkt & ", 1, 1, getdate(), 1)")
+        ' Two attachments, one of them with no deleted flag: the claim stays one row.
+        Insert("FILES", "INSERT INTO FILES (F_Nazev, AttachDocID, AttachDocType, Deleted) VALUES (N'R027-1.pdf', " & ID & ", 350, NULL)")
+        Insert("FILES", "INSERT INTO FILES (F_Nazev, AttachDocID, AttachDocType, Deleted) VALUES (N'R027-2.pdf', " & ID & ", 350, 0)")
         Using F As New Seznam_Reklamace With {.ModuleKey = "REKLAM_DODAV"}
             F.Show()
             Application.DoEvents()
             Dim Grid = Find(Of UltraGrid)(Find(Of Synaptic_Reklamace_Seznam)(F, "Synaptic_Reklamace_Seznam1"), "Grd")
             WaitFor(Function() Grid.Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID").Value) = ID))
-            Dim Radek = Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID)
+            Dim Radek = Assert.Single(Grid.Rows.Cast(Of UltraGridRow).Where(Function(r) CInt(r.Cells("ID").Value) = ID))
             Assert.Equal("DOD027", CStr(Radek.Cells("Zkratka_DOD").Value & ""))
             Assert.Equal("Zákazník 027", CStr(Radek.Cells("Odberatel_Dodavatel").Value & "").Trim)
+            Assert.Equal(2, CInt(Radek.Cells("PocetPriloh").Value))
         End Using
     End Sub
 
@@ -253,6 +257,38 @@ Public Class ReklamaceTests
         Assert.Equal(1, Prodano)
         Assert.Equal(Partner, CInt(Value("SELECT ID_Kontakt FROM VRACENKY_Polozky WHERE ID_Vracenka=@ID", ID)))
         Assert.Equal(Faktura, CInt(Value("SELECT ID_Doklad FROM VRACENKY_Polozky WHERE ID_Vracenka=@ID", ID)))
+    End Sub
+
+    ''' <summary>
+    ''' A returned item resolved as a refund, with its sale line and no issue slip: the returns list's
+    ''' Add_Dobropis makes the customer's credit note, and the item is linked to the credit note's
+    ''' stock document.
+    ''' </summary>
+    <Fact>
+    Public Sub Vracenky_DobropisKVracenePolozce()
+        Made.Insert(0, "DELETE FROM SKLAD_Karty WHERE ID_Produkt=" & Produkt)
+        Made.Insert(0, "DELETE FROM DOKLADY WHERE ID_Kontakt=" & Partner)
+        Made.Insert(0, "DELETE FROM DOKLADY_Prijemky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")")
+        Made.Insert(0, "DELETE FROM DOKLADY_Polozky WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt=" & Partner & ")")
+        Dim Faktura = Insert("DOKLADY", "INSERT INTO DOKLADY (ID_TypDokladu, ID_DruhDokladu, ID_Kontakt, Cislo_Dokladu, Datum) VALUES (2, 1, " & Partner & ", N'F027-2', getdate())")
+        Dim Prodej = Insert("DOKLADY_Polozky", "INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, ID_Produkt, Mnozstvi_Vydej, Cena_MJ_PoSleve, Cena_Celkem_PoSleve) VALUES (" & Faktura & ", 1, " & Produkt & ", 2, 470, 940)")
+        Dim Vracenka = CInt(Value("INSERT INTO VRACENKY (ID_Kontakt, ID_Stredisko, Datum) VALUES (" & Partner & ", 1, getdate()); SELECT SCOPE_IDENTITY()"))
+        Dim ID = CInt(Value("INSERT INTO VRACENKY_Polozky (ID_Vracenka, ID_Kontakt, ID_Skupina, ID_Produkt, ID_Doklad, ID_Doklad_Polozka, Mnozstvi, ID_Reseni) VALUES (" & Vracenka & ", " & Partner & ", " & Skupina & ", " & Produkt & ", " & Faktura & ", " & Prodej & ", 1, 1); SELECT SCOPE_IDENTITY()"))
+        Dim Messages As New List(Of String)
+        Using F As New Seznam_Vracenky With {.ModuleKey = "VRACENKY"}
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of ctlVratky)(F, "Synaptic_Vracenky_Seznam1")
+            Dim Grid = Find(Of UltraGrid)(Seznam, "Grd")
+            WaitFor(Function() Grid.Rows.Cast(Of UltraGridRow).Any(Function(r) CInt(r.Cells("ID_Polozka").Value) = ID))
+            Grid.Selected.Rows.Clear()
+            Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID_Polozka").Value) = ID).Selected = True
+            Playing(New List(Of KeyValuePair(Of Type, Action(Of Form))), Messages, Sub() ClickTool(Toolbar(Seznam), "Add_Dobropis"),
+                    Function() CInt(Value("SELECT isnull(RS_Dobropis_ID,-1) FROM VRACENKY_Polozky WHERE ID=@ID", ID)) > 0 AndAlso Not Application.OpenForms.Cast(Of Form).Any(Function(x) x.Modal))
+        End Using
+        Dim Dobropis = CInt(Value("SELECT RS_Dobropis_ID FROM VRACENKY_Polozky WHERE ID=@ID", ID))
+        Dim Vydejka = CInt(Value("SELECT ID FROM DOKLADY_Prijemky WHERE ID_Doklad=@ID", Dobropis))
+        Assert.Equal(Vydejka, CInt(Value("SELECT ID_Vydejka FROM VRACENKY_Polozky WHERE ID=@ID", ID)))
     End Sub
 
     <Fact>
