@@ -43,19 +43,21 @@ Public Class ctlA1
         ' later on the last day still match. For example, DateTo of 31.01 becomes 31.01 23:59:59.
         SQLCommand.Parameters.AddWithValue("@DateTo", DateTo.Date.AddSeconds(86399))
         Dim dr As SqlClient.SqlDataReader = SQLCommand.ExecuteReader()
+        Dim bOK As Boolean = True
         Do While dr.Read()
             Batch.AppendLine("INSERT INTO UCTO_Kontrolni_Hlaseni_Polozka ( ID_Kontrolni_Hlaseni, ID_Dokladu, ID_Sekce, Datum_Vytvoreni, ID_Uzivatele ) VALUES ('" & IDKh & " ', " & dr("ID") & " , " & Sekce.A1 & " , " & "GetDate(), " & CurrentConnection.mdCurrent.User.ID & ")")
             BatchSizeCurrent += 1
             ' Inserts are sent in chunks of BatchSize. For example, 250 documents give three round
             ' trips of 100, 100 and 50.
             If BatchSizeCurrent >= BatchSize Then
-                CommitAndClear()
+                If Not CommitAndClear() Then bOK = False
             End If
         Loop
         ' This flushes the remainder below BatchSize. When no document matched, the batch is empty
         ' and nothing is sent.
-        CommitAndClear()
+        If Not CommitAndClear() Then bOK = False
         dr.Close()
+        Return bOK
 
     End Function
     Function GetViewQuery() As String
