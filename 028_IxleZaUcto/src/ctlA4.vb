@@ -49,8 +49,8 @@ Public Class ctlA4
         Dim bOK As Boolean = True
 
         ' The threshold adds the absolute tax-inclusive amounts (SDani) at rates 10, 15 and 21
-        ' only. The DPH0 join does not count towards it. For example, 6000 at 21 plus 4500 at 15
-        ' gives 10500, so the document is listed. A document of -12000 also counts as 12000.
+        ' only. For example, 6000 at 21 plus 4500 at 15 gives 10500, so the document is listed.
+        ' A document of -12000 also counts as 12000.
         query = "select " & vbLf & _
         "d.ID " & vbLf & _
         "from doklady d " & vbLf & _
@@ -58,7 +58,6 @@ Public Class ctlA4
         " left join a_Ciselnik on a_Ciselnik.ID  = k.Stat " & vbLf & _
         " left join a_Ciselnik_Staty_Skupiny on a_Ciselnik_Staty_Skupiny.ID_Stat = k.Stat " & vbLf & _
         " left join a_Ciselnik_CIS_SkupinyStatu on a_Ciselnik_CIS_SkupinyStatu.ID = a_Ciselnik_Staty_Skupiny.ID_Skupina   " & vbLf & _
-        "left join (select * from DOKLADY_DPH where Sazba = 0 ) DPH0 on d.ID = DPH0.ID_Doklad " & vbLf & _
         "left join (select * from DOKLADY_DPH where Sazba = 21) DPH21 on d.ID = DPH21.ID_Doklad " & vbLf & _
         "left join (select * from DOKLADY_DPH where Sazba = 15) DPH15 on d.ID = DPH15.ID_Doklad " & vbLf & _
         "left join (select * from DOKLADY_DPH where Sazba = 10) DPH10 on d.ID = DPH10.ID_Doklad " & vbLf & _
@@ -139,7 +138,6 @@ Public Class ctlA4
 "left join UCTO_CIS_Rezim_Plneni on UCTO_CIS_Rezim_Plneni.ID = kh.Id_Kod_Rezimu_Plneni " & vbLf & _
 "left join UCTO_CIS_ZDPH on UCTO_CIS_ZDPH.ID = kh.IsZDPH " & vbLf & _
 "left join SYSTEM_Kontakty k on k.ID = d.id_Kontakt " & vbLf & _
-"left join (select * from DOKLADY_DPH where Sazba = 0 ) DPH0 on d.ID = DPH0.ID_Doklad " & vbLf & _
 "left join (select * from DOKLADY_DPH where Sazba = 21) DPH21 on d.ID = DPH21.ID_Doklad " & vbLf & _
 "left join (select * from DOKLADY_DPH where Sazba = 15) DPH15 on d.ID = DPH15.ID_Doklad " & vbLf & _
 "left join (select * from DOKLADY_DPH where Sazba = 10) DPH10 on d.ID = DPH10.ID_Doklad " & vbLf & _

@@ -61,7 +61,6 @@ Public Class ctlA5Prehled
                 "from UCTO_Kontrolni_Hlaseni_Polozka kh" & vbLf & _
                 "join Doklady d on d.ID = kh.ID_Dokladu" & vbLf & _
                 "left join SYSTEM_Kontakty k on k.ID = d.id_Kontakt " & vbLf & _
-                "left join (select * from DOKLADY_DPH where Sazba = 0 ) DPH0 on  d.ID = DPH0.ID_Doklad  " & vbLf & _
                 "left join (select * from DOKLADY_DPH where Sazba = 10) DPH10 on d.ID = DPH10.ID_Doklad " & vbLf & _
                 "left join (select * from DOKLADY_DPH where Sazba = 15) DPH15 on d.ID = DPH15.ID_Doklad " & vbLf & _
                 "left join (select * from DOKLADY_DPH where Sazba = 21) DPH21 on d.ID = DPH21.ID_Doklad " & vbLf & _
