@@ -80,7 +80,7 @@ Partial Public Class frmKontrolniHlaseni
             Jmeno_Prav_Osoby40.Text = Trim(Reader("Jmeno_Prav_Osoby") & "")
             Prijmeni_Pod_Osoby41.Text = Trim(Reader("Prijmeni_Pod_Osoby") & "")
 
-            FillListOfDruhOsoby(Typ_Pod_Osoby42, Reader("Typ_Pod_Osoby") & "")
+            FillListOfDruhOsoby(Typ_Pod_Osoby42, Trim(Reader("Typ_Pod_Osoby") & ""))
 
             Jmeno_Prav_Osoby_Obchodni43.Text = Trim(Reader("Jmeno_Prav_Osoby_Obchodni") & "")
         End While
