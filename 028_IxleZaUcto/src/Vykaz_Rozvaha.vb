@@ -216,6 +216,7 @@ Public Class Vykaz_Rozvaha
                 t.Tag = iIDVykaz
                 t.Nacist()
                 t.ShowDialog()
+                t.Dispose()
         End Select
     End Sub
 
