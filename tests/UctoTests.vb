@@ -652,6 +652,14 @@ Public Class UctoTests
             Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
             Using F = Open(New frmKontrolniHlaseni)
                 Hlaseni = NoveHlaseni(F)
+                ' A manual base of section C with decimals, filtered, reads back whole.
+                Dim Taby = Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(F, "tbMain")
+                Taby.SelectedTab = Taby.Tabs.Cast(Of Infragistics.Win.UltraWinTabControl.UltraTab).Single(Function(t) t.Text = "C.")
+                Application.DoEvents()
+                Dim Rucni = Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmZaklady_Dane_A4_A5_ZSRucni")
+                Rucni.Value = 1234.56D
+                Find(Of Ixleza.Controls.IStandardButton)(F, "IStandardButton2").PerformClick()
+                Assert.Equal(1234.56D, CDec(Rucni.Value))
             End Using
             Assert.Equal(Now.Month, CInt(Value("SELECT Mesic FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)))
             Assert.Equal("4", Value("SELECT convert(varchar(10), ID_Sekce) FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=" & Hlaseni & " AND ID_Dokladu=@ID", Doklady(0)))
