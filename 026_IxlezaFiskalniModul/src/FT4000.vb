@@ -120,8 +120,9 @@ Public Class FT4000
     Private Sub cboTypOperace_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTypOperace.ValueChanged
 
         ' Nacist sets SelectedIndex before FrmLoaded becomes True. So the first fill neither
-        ' queries the database nor prefills any tab.
-        If FrmLoaded = False Then Exit Sub
+        ' queries the database nor prefills any tab. A later Nacist clears the list, which
+        ' leaves nothing selected.
+        If FrmLoaded = False OrElse cboTypOperace.SelectedItem Is Nothing Then Exit Sub
 
         Dim oDok As DokladInfo = LoadDokladInfo()
 
@@ -188,7 +189,9 @@ Public Class FT4000
     Public Function Print() As Boolean
 
         ' DataValue holds the TypOperace value given when the item was added. False is returned,
-        ' with a message, only when no operation is chosen.
+        ' with a message, when the placeholder is chosen, and without one when a copy's type
+        ' selected no operation.
+        If cboTypOperace.SelectedItem Is Nothing Then Return False
         Select Case CInt(cboTypOperace.SelectedItem.DataValue)
 
             Case FT4000.TypOperace.VkladDoPokladny
