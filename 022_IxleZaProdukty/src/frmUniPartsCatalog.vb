@@ -110,10 +110,10 @@ Public Class frmUniPartsCatalog
                 "				LEFT JOIN " & _
                 "				SKLAD_Produkty_Obrazky Obrazky with (nolock) ON Obrazky.ID=PrvniObrazek.ID " & _
                 "				LEFT JOIN " & _
-                "				(SELECT Sum(MJ_FIFO) - SUM(MJ_Rezervace) as Skladem, p.ID_Parent FROM SKLAD_Karty s JOIN SKLAD_Produkty P ON s.id_produkt=p.ID  WHERE s.ID_Sklad = " & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & " GROUP BY p.ID_Parent) Sklady1 " & _
+                "				(SELECT Sum(MJ_FIFO) - SUM(isnull(MJ_Rezervace,0.00)) as Skladem, p.ID_Parent FROM SKLAD_Karty s JOIN SKLAD_Produkty P ON s.id_produkt=p.ID  WHERE s.ID_Sklad = " & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & " GROUP BY p.ID_Parent) Sklady1 " & _
                 "				ON Sklady1.ID_Parent=Skupiny.ID " & _
                 "				LEFT JOIN " & _
-                "				(SELECT Sum(MJ_FIFO) - SUM(MJ_Rezervace) as Skladem, p.ID_Parent FROM SKLAD_Karty s JOIN SKLAD_Produkty P ON s.id_produkt=p.ID  WHERE s.ID_Sklad IN (SELECT ID FROM Provozovny_Cis_Sklady WHERE ID_Level=1) AND s.ID_Sklad != " & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & " GROUP BY p.ID_Parent) Sklady2 " & _
+                "				(SELECT Sum(MJ_FIFO) - SUM(isnull(MJ_Rezervace,0.00)) as Skladem, p.ID_Parent FROM SKLAD_Karty s JOIN SKLAD_Produkty P ON s.id_produkt=p.ID  WHERE s.ID_Sklad IN (SELECT ID FROM Provozovny_Cis_Sklady WHERE ID_Level=1) AND s.ID_Sklad != " & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & " GROUP BY p.ID_Parent) Sklady2 " & _
                 "				ON Sklady2.ID_Parent=Skupiny.ID " & _
                 "				LEFT JOIN " & _
                 "				(SELECT SUM(MJ_Skladem) as Skladem, ID_Skupina FROM SYSTEM_Kontakty_Dodavatele_StavSkladu with (nolock) GROUP BY ID_Skupina) StavyDodavatele " & _
