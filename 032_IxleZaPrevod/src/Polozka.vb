@@ -89,6 +89,7 @@ Public Class Polozka
             Dim sqlCom As New SqlClient.SqlCommand("SELECT * from DOKLADY_Prevody_Polozky where ID=@ID", Connection)
             sqlCom.Parameters.AddWithValue("@ID", iID)
             Dim sqlDat As SqlClient.SqlDataReader = sqlCom.ExecuteReader
+            Try
             If sqlDat.Read Then
                 Polozka_Produkt1.IDPodprodukt = Val(sqlDat!Z_ID_Podprodukt & "")
                 Polozka_Produkt2.IDPodprodukt = Val(sqlDat!C_ID_Podprodukt & "")
@@ -106,7 +107,9 @@ Public Class Polozka
 
                 Me.TxtPoznamka.Text = Trim(sqlDat!Poznamka & "")
             End If
-            Database.Close(sqlDat, sqlCom)
+            Finally
+                Database.Close(sqlDat, sqlCom)
+            End Try
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
