@@ -220,6 +220,22 @@ Public Class FiskalTests
         Assert.True(IsDBNull(Sql("SELECT PrintedOnFiskal FROM DOKLADY_PrijmoveDoklady WHERE ID=@p0", ID)))
     End Sub
 
+    ''' <summary>
+    ''' A withdrawal already on the FT4000 register: 017's expense voucher print offers a copy, whose
+    ''' operation it does not name, so printing fails and sends nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub FT4000_AVoucherAlreadyOnTheRegisterIsNotSentAgain()
+        Setting("Fiskal.PouzivatFiskalniModul", "1")
+        Setting("Fiskal.FiskalType", CInt(Core.NETCore.Hardware.FiscalRegister.FiskalType.Varos).ToString)
+        Dim ID = Voucher(2, 120, "Nákup")
+        Sql("UPDATE DOKLADY_PrijmoveDoklady SET PrintedOnFiskal=1, FiskalPrintType=3 WHERE ID=@p0", ID)
+        Using F As New IxleZa.Pokladna.Tisk_VydajovyDoklad(ID)
+            Assert.False(Find(Of FT4000)(F, "FT40001").Print())
+        End Using
+        Assert.Empty(Register.Record)
+    End Sub
+
     <Fact>
     Public Sub BOWA_AnInvoicePaymentGoesOutNegative_AndItsCopyIsPrintable()
         Dim ID = Voucher(2, 150, "Úhrada faktury 7")
