@@ -398,7 +398,10 @@ Public Class PrevodTests
         End Using
     End Sub
 
-    ''' <summary>6 of the product need 12 of A where 10 are in stock: the dialog reports the shortage and does not produce.</summary>
+    ''' <summary>
+    ''' 6 of the product need 12 of A where 10 are in stock: the dialog reports the shortage and does
+    ''' not produce. Its lines show what the cards (with no reservation) hold: A 10, short; B 8, enough.
+    ''' </summary>
     <Fact>
     Public Sub PREHLED_VYROBY_RefusesAProductWithoutEnoughComponents()
         Vyrobek()
@@ -407,6 +410,9 @@ Public Class PrevodTests
             Application.DoEvents()
             Vybrat(f, 6)
             Assert.Equal("Pro některé položky není dostatečná zásoba", Find(Of Control)(f, "lblResult").Text)
+            Dim Dily = Find(Of UltraGrid)(f, "IxleZaGrid1").Rows(0).ChildBands(0).Rows.Cast(Of UltraGridRow).OrderBy(Function(r) CDbl(r.Cells("Potreba").Value)).ToList
+            Assert.Equal({8.0, 10.0}, Dily.Select(Function(r) CDbl(r.Cells("Dispozice").Value)))
+            Assert.Equal({1, 0}, Dily.Select(Function(r) CInt(r.Cells("State").Value)))
             Assert.False(Find(Of Control)(f, "btnVyrobit").Enabled)
             Assert.Equal(10.0, Skladem(SkladZdroj, ProduktA))
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Vyroba WHERE ID_Sklad=@p0", SkladZdroj)))
