@@ -243,9 +243,10 @@ Public Class AddInventarizace
         Dim cmd As New SqlClient.SqlCommand
         cmd.Connection = Core.NETCore.Database.Connection
         Try
-            ' Closing empties both tables completely, so no stocktake data outlives the form.
-            cmd.CommandText = "TRUNCATE TABLE UCTO_Inventarizace " & _
-                "TRUNCATE TABLE UCTO_Inventarizace_Polozky  "
+            ' Closing removes this form's header and items, so no stocktake data outlives the form.
+            cmd.CommandText = "DELETE FROM UCTO_Inventarizace WHERE ID=@ID " & _
+                "DELETE FROM UCTO_Inventarizace_Polozky WHERE ID_Inventarizace=@ID"
+            cmd.Parameters.AddWithValue("@ID", iID)
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
