@@ -16,10 +16,9 @@ Public Class Sklad_Prijmy
     Public Sub New()
         InitializeComponent()
 
-        ' DateSerial normalises out-of-range parts. Month 0 rolls back to December of the previous
-        ' year, and a day past the end of the shorter month spills forward, so day 31 with month 2
-        ' lands on the 2nd or 3rd of March.
-        AxFindBar1.FilterDateFrom = DateSerial(Now.Year, Now.Month - 1, Now.Day)
+        ' AddMonths keeps the day within the target month: in January the start falls in December
+        ' of the previous year, and on 31 March it becomes the last day of February.
+        AxFindBar1.FilterDateFrom = Now.Date.AddMonths(-1)
         AxFindBar1.FilterDateTo = Now
         ' The names before each colon match column aliases in the query in Nacist, so keep them in
         ' step when renaming a column there.
@@ -51,7 +50,7 @@ Public Class Sklad_Prijmy
            "            DOKLADY_Prijemky.Cislo, " & _
            "            DOKLADY_Prijemky.Datum, " & _
            "            DOKLADY_CIS_Druh_Prijmu.Nazev as DruhPrijmu ," & _
-           "           isnull(std_Kontakty.Nazev_Firmy,0) + isnull(DOKLADY_Prijemky.Dodavatel_Text,'') AS Dodavatel, " & _
+           "           isnull(std_Kontakty.Nazev_Firmy,'') + isnull(DOKLADY_Prijemky.Dodavatel_Text,'') AS Dodavatel, " & _
            "            '(' + PROVOZOVNY_CIS_Sklady.Number + ')' + ' ' + PROVOZOVNY_CIS_Sklady.Name AS Sklad," & _
            "            '(' + PROVOZOVNY_CIS_Strediska.Number + ')' + ' ' + PROVOZOVNY_CIS_Strediska.Nazev AS Stredisko," & _
            "          DOKLADY_Polozky.Mnozstvi_Prijem as Mnozstvi ," & _
@@ -311,10 +310,11 @@ Public Class Sklad_Prijmy
     Private Sub Edit()
         Try
             ' The ID cell holds the receipt id, not the item id, so every line of the same receipt
-            ' opens the same receipt. With nothing selected, Rows(0) throws and the empty Catch
-            ' leaves the view unchanged.
+            ' opens the same receipt. With nothing selected, Rows(0) throws and the Catch reports
+            ' the error.
             Prijemka.GetNew.Open(CInt(Grd.Selected.Rows(0).Cells("ID").Value))
-        Catch
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 End Class
