@@ -257,10 +257,11 @@ Public Class Sklad_Vydeje
     Private Sub Edit()
         Try
             ' ID is the note's ID, not the item's ID (ID_Polozka), so any item row opens its whole
-            ' note. Only the first selected row is opened. With no selection the catch ignores the
+            ' note. Only the first selected row is opened. With no selection the catch reports the
             ' error and nothing opens.
             Vydejka.GetNew.Open(Grd.Selected.Rows(0).Cells("ID").Value)
         Catch ex As Exception 'Nejsou data
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
