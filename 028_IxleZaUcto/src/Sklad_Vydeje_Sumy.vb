@@ -11,7 +11,7 @@ Public Class Sklad_Vydeje_Sumy
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
-        AxFindBar1.FilterDateFrom = DateSerial(Now.Year, Now.Month - 1, Now.Day)
+        AxFindBar1.FilterDateFrom = Now.Date.AddMonths(-1)
         AxFindBar1.FilterDateTo = Now
         ' The keys before each colon must match column aliases returned by the query in Nacist, or
         ' the find bar has no column to search or filter on.
