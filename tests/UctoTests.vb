@@ -330,31 +330,40 @@ Public Class UctoTests
         End Try
     End Sub
 
-    ''' <summary>An unsent report (no sender yet) opens from the list with its items and an empty sender.</summary>
+    ''' <summary>An unsent report (no sender yet) opens from the list with its items and an empty sender; an item opened from it shows its weight.</summary>
     <Fact>
     Public Sub Intrastat_AnUnsentReportOpensWithItsItems()
         Dim ID = CInt(Value("INSERT INTO INTRASTAT_Report (Rok, Mesic, IDTyp, SestavenoDatum, SestavenoIDUzivatel) VALUES (2026, 11, 1, getdate(), 1); SELECT SCOPE_IDENTITY()"))
         Try
-            Value("INSERT INTO INTRASTAT_Report_Items (IDReport, ProductWeight, TotalValue) VALUES (@ID, 2.5, 1000)", ID)
+            Value("INSERT INTO INTRASTAT_Report_Items (IDReport, ProductWeight, TotalValue, ProductQty) VALUES (@ID, 2.5, 1000, 3)", ID)
             Using F = Open(New FLIntrastat)
                 Dim Grd = Find(Of UltraGrid)(F, "IxleZaGrid1")
                 Grd.Selected.Rows.Clear()
                 Rows(Grd).Single(Function(x) CInt(x.Cells("ID").Value) = ID).Selected = True
                 Application.DoEvents()
-                Dim Polozky As Integer = 0, Odeslano As String = Nothing
+                Dim Polozky As Integer = 0, Odeslano As String = Nothing, Vaha As Object = Nothing
                 WithDialog(Of FDIntrastatReport)(Sub() ClickTool(F, "Otevřít"),
                                                  Sub(Dlg)
-                                                     Dim Items = Find(Of UltraGrid)(Find(Of Control)(Dlg, "CtlIntrastatReportItems1"), "IxleZaGrid1")
+                                                     Dim Ctl = Find(Of Control)(Dlg, "CtlIntrastatReportItems1")
+                                                     Dim Items = Find(Of UltraGrid)(Ctl, "IxleZaGrid1")
                                                      Dim Till = Now.AddSeconds(10)
                                                      Do While Items.Rows.Count = 0 AndAlso Now < Till
                                                          Application.DoEvents()
                                                      Loop
                                                      Polozky = Items.Rows.Count
                                                      Odeslano = Find(Of Control)(Dlg, "lblOdeslano").Text
+                                                     Items.Rows(0).Selected = True
+                                                     Application.DoEvents()
+                                                     WithDialog(Of FDIntrastatReportItem)(Sub() ClickTool(Ctl, "Otevřít"),
+                                                                                          Sub(P)
+                                                                                              Vaha = Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(P, "nmVaha").Value
+                                                                                              P.Close()
+                                                                                          End Sub)
                                                      Dlg.Close()
                                                  End Sub)
                 Assert.Equal(1, Polozky)
                 Assert.Equal(" - ", Odeslano)
+                Assert.Equal(2.5, CDbl(Vaha))
             End Using
         Finally
             Value("DELETE FROM INTRASTAT_Report_Items WHERE IDReport=@ID; DELETE FROM INTRASTAT_Report WHERE ID=@ID", ID)
@@ -415,17 +424,26 @@ Public Class UctoTests
             Value("INSERT INTO UCTO_Denik (ID_Doklad, Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka) VALUES " &
                   "(" & Zaplacena & ", getdate(), '311901', '604901', 1000, 1000), (" & Zaplacena & ", getdate(), '221000', '311901', 1000, 1000), " &
                   "(" & Otevrena & ", getdate(), '311901', '604901', 700, 700), (" & Otevrena & ", getdate(), '221000', '311901', 200, 200)")
+            Dim Tisk = Sub(F As AddInventarizace)
+                           Dim Ucet = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboUcet")
+                           Ucet.Value = "311901"
+                           ' This machine has no printer installed; the preview names one.
+                           Dim Tiskarna = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboTiskarna")
+                           Tiskarna.Items.Add("Tiskárna", "Tiskárna")
+                           Tiskarna.SelectedIndex = 0
+                           ' The print button is a label; the user's click raises its Click.
+                           GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(F, "btnPrint"), {EventArgs.Empty})
+                           Application.DoEvents()
+                       End Sub
             Using F = Open(New AddInventarizace(Now.Year, "000000"))
-                Dim Ucet = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboUcet")
-                Ucet.Value = "311901"
-                ' This machine has no printer installed; the preview names one.
-                Dim Tiskarna = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboTiskarna")
-                Tiskarna.Items.Add("Tiskárna", "Tiskárna")
-                Tiskarna.SelectedIndex = 0
-                ' The print button is a label; the user's click raises its Click.
-                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(F, "btnPrint"), {EventArgs.Empty})
-                Application.DoEvents()
+                Tisk(F)
                 Assert.Equal("FV-INV-2|700.00|200.00|500.00", Value("SELECT CisloDokladu + '|' + convert(varchar(20), CastkaMD) + '|' + convert(varchar(20), CastkaDL) + '|' + convert(varchar(20), Castka) FROM UCTO_Inventarizace_Polozky"))
+                Assert.Equal(1, CInt(Value("SELECT count(*) FROM UCTO_Inventarizace_Polozky")))
+                Assert.Equal("311901", Value("SELECT Ucet FROM UCTO_Inventarizace"))
+                ' A second stocktake made and closed meanwhile (another user's) leaves this one's rows.
+                Dim G = Open(New AddInventarizace(Now.Year, "000000"))
+                Tisk(G)
+                G.Close()
                 Assert.Equal(1, CInt(Value("SELECT count(*) FROM UCTO_Inventarizace_Polozky")))
                 Assert.Equal("311901", Value("SELECT Ucet FROM UCTO_Inventarizace"))
             End Using
