@@ -95,6 +95,7 @@ Public Class Vykaz_Rozvaha_Seznam
         If obj.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Nacist()
         End If
+        obj.Dispose()
     End Sub
 
     Private Sub Edit()
