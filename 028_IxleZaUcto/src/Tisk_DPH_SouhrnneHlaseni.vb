@@ -11,6 +11,7 @@ Public Class Tisk_DPH_SouhrnneHlaseni
     ''' both keyed by this value.
     ''' </summary>
     Private iID As Integer = -1
+    Private bUlozeno As Boolean = False
     Public Sub New()
 
         ' This call is required by the Windows Form Designer.
@@ -46,13 +47,15 @@ Public Class Tisk_DPH_SouhrnneHlaseni
     End Sub
 
     Private Sub Ulozit()
+        Dim pdh As ADODB.Recordset = Nothing
+        bUlozeno = False
         Try
 
             ' Deletes this report's existing items first, so saving again before each print or
             ' preview does not add duplicate items.
             Dim SPROC As New SqlClient.SqlCommand("DELETE UCTO_DPH_VYKAZ_SouhrnneHlaseni_Polozky where ID_Vykaz=" & iID & " ", Core.NETCore.Database.Connection)
-            ' CommandTimeout is in seconds, so this is 600000 s.
-            SPROC.CommandTimeout = 10 * 60 * 1000
+            ' CommandTimeout is in seconds, so this is ten minutes.
+            SPROC.CommandTimeout = 10 * 60
             SPROC.ExecuteNonQuery()
             Core.NETCore.Database.Close(SPROC)
 
@@ -62,7 +65,7 @@ Public Class Tisk_DPH_SouhrnneHlaseni
                 SPROC = New SqlClient.SqlCommand("EXEC sp_UCTO_DPH_SouhrnneHlaseni " & iID & ",@Rok,@Ctvrtleti, -1 ", Core.NETCore.Database.Connection)
                 SPROC.Parameters.AddWithValue("@Rok", CboRok.SelectedItem.DataValue)
                 SPROC.Parameters.AddWithValue("@Ctvrtleti", CboCtvrtleti.SelectedItem.DataValue)
-                SPROC.CommandTimeout = 10 * 60 * 1000
+                SPROC.CommandTimeout = 10 * 60
                 SPROC.ExecuteNonQuery()
                 Core.NETCore.Database.Close(SPROC)
 
@@ -70,13 +73,13 @@ Public Class Tisk_DPH_SouhrnneHlaseni
                 SPROC = New SqlClient.SqlCommand("EXEC sp_UCTO_DPH_SouhrnneHlaseni " & iID & ",@Rok, -1 , @Mesic ", Core.NETCore.Database.Connection)
                 SPROC.Parameters.AddWithValue("@Rok", CboRok.SelectedItem.DataValue)
                 SPROC.Parameters.AddWithValue("@Mesic", cboMesic.SelectedItem.DataValue)
-                SPROC.CommandTimeout = 10 * 60 * 1000
+                SPROC.CommandTimeout = 10 * 60
                 SPROC.ExecuteNonQuery()
                 Core.NETCore.Database.Close(SPROC)
             End If
 
 
-            Dim pdh As New ADODB.Recordset
+            pdh = New ADODB.Recordset
             pdh.Open("SELECT * FROM UCTO_DPH_VYKAZ_SouhrnneHlaseni WHERE ID=" & iID, Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             ' The header is written only when a row with this ID already exists; this method never
             ' inserts one.
@@ -117,9 +120,18 @@ Public Class Tisk_DPH_SouhrnneHlaseni
             End If
             pdh.Close()
             pdh = Nothing
+            bUlozeno = True
 
         Catch
+            ' Preview and print are skipped when saving fails.
             Ixleza.Controls.UI.MsgboxTranslated(Err.Description)
+            Try
+                If pdh IsNot Nothing AndAlso (pdh.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then
+                    If pdh.EditMode <> ADODB.EditModeEnum.adEditNone Then pdh.CancelUpdate()
+                    pdh.Close()
+                End If
+            Catch
+            End Try
         End Try
 
     End Sub
@@ -156,6 +168,7 @@ Public Class Tisk_DPH_SouhrnneHlaseni
 
         ' Saves first so the printed report uses the items just generated for the chosen period.
         Ulozit()
+        If Not bUlozeno Then Exit Sub
 
         Call Printing.Print.Print(CboDokument.SelectedItem.DataValue, , iID, , , , , CurrentConnection.mdCurrent.User.UserName, CboTiskarna.SelectedItem.DataValue, nm_Kopie.Value)
 
@@ -217,6 +230,7 @@ Public Class Tisk_DPH_SouhrnneHlaseni
 
         Try
             Ulozit()
+            If Not bUlozeno Then Exit Sub
             ' Passes the printer's display text here, while Print passes its DataValue.
             Call Printing.Print.NahledTisk(CboDokument.SelectedItem.DataValue, iID, , , , , CboTiskarna.SelectedItem.DisplayText)
         Catch
