@@ -286,11 +286,15 @@ Partial Public Class Tisk_Faktura
                     End If
                 End If
 
-                ' Whether the address can be edited depends only on the global setting here.
+                ' For these default addresses the global setting decides: with e-mailing not allowed,
+                ' the send checkbox is unticked and locked, so Print sends nothing. A partner's own
+                ' e-mailing settings (above) stand.
                 If Core.Setting.SettingForPrint.AllowSendDocumentsViaEmail Then
                     Me.txtEmailAdress.Enabled = True
                 Else
                     Me.txtEmailAdress.Enabled = False
+                    Me.chkSendByEmail.Checked = False
+                    Me.chkSendByEmail.Enabled = False
                 End If
 
 
