@@ -120,11 +120,14 @@ Public Class Tisk_Vydejka
                 End If
 
 
+                ' For these default addresses, with e-mailing not allowed the send checkbox is
+                ' unticked and locked, so Print sends nothing. A partner's own settings stand.
                 If SettingForPrint.AllowSendDocumentsViaEmail Then
                     txtEmailAdress.Enabled = True
                 Else
                     txtEmailAdress.Enabled = False
-
+                    chkSendByEmail.Checked = False
+                    chkSendByEmail.Enabled = False
                 End If
                 PrintEmailAttachment1.SendPDF = True
                 PrintEmailAttachment1.SendEDI = False
