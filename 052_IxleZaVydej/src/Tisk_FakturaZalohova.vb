@@ -95,13 +95,17 @@ Public Class Tisk_FakturaZalohova
                     txtEmailAdress.Text &= pair.Content & ";"
                 Next
             End If
-            ' The global email permission decides the enabled state only in this branch.
+            ' The global email permission applies only in this branch (default addresses): when it
+            ' is off, the send checkbox is unticked and locked, so Print sends nothing. A partner's
+            ' own settings above stand.
             If Setting.SettingForPrint.AllowSendDocumentsViaEmail = True Then
                 txtEmailAdress.Enabled = True
                 gbSendEmail.Enabled = True
             Else
                 txtEmailAdress.Enabled = False
                 gbSendEmail.Enabled = False
+                chkSendByEmail.Checked = False
+                chkSendByEmail.Enabled = False
             End If
             ' Without partner settings, only a PDF is attached by default.
             PrintEmailAttachment1.SendPDF = True
