@@ -227,14 +227,17 @@ Public Class Tisk_Dobropis
             PrintEmailAttachment1.SendItems = False
             PrintEmailAttachment1.SendItemsFormat = Core.NETCore.Exporting.DataExporter.ExportType.API_format_Sloupce
 
-            ' This holds only until chkSendByEmail changes, because SetTlacitka then sets the
-            ' field from the checkbox alone.
+            ' For these default addresses, with e-mailing not allowed the send checkbox is unticked
+            ' and locked, so SetTlacitka keeps the field disabled and Print sends nothing. A
+            ' partner's own settings above stand.
             If SettingForPrint.AllowSendDocumentsViaEmail Then
 
 
                 txtEmailAdress.Enabled = True
             Else
                 txtEmailAdress.Enabled = False
+                chkSendByEmail.Checked = False
+                chkSendByEmail.Enabled = False
             End If
 
         End If
