@@ -172,12 +172,15 @@ Partial Public Class Tisk_Paragon
                         Next
                     End If
 
-                    ' The address box is editable only when sending documents by e-mail is allowed
-                    ' in the print settings.
+                    ' For these default addresses, sending is possible only when sending documents by
+                    ' e-mail is allowed in the print settings; otherwise the send checkbox is unticked
+                    ' and locked, so Print sends nothing. A partner's own settings above stand.
                     If Setting.SettingForPrint.AllowSendDocumentsViaEmail = True Then
                         Me.txtEmailAdress.Enabled = True
                     Else
                         Me.txtEmailAdress.Enabled = False
+                        Me.chkSendByEmail.Checked = False
+                        Me.chkSendByEmail.Enabled = False
                     End If
                     'Defaultni zakovany export je do PDF
                     PrintEmailAttachment1.SendPDF = True
