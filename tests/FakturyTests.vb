@@ -246,6 +246,28 @@ Public Class FakturyTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' With e-mailing of documents not allowed (db/ has no row 100018001), a recipient without stored
+    ''' e-mailing settings but with an e-mail among its contacts gets the send checkbox of Tisk_Faktura
+    ''' unticked and locked.
+    ''' </summary>
+    <Fact>
+    Public Sub Tisk_DoesNotEmailWhenEmailingIsNotAllowed()
+        Dim ID = Faktura()
+        Value("INSERT INTO SYSTEM_Kontakty_SeznamKontaktu (KontaktID, TypKontaktuID, ObsahKontaktu) VALUES (@ID, 1, N'odberatel@example.cz')", Partner)
+        Try
+            Using Frm As New IxleZa.Vydej.Tisk_Faktura(ID)
+                Frm.Show()
+                Application.DoEvents()
+                Dim Poslat = Find(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(Frm, "chkSendByEmail")
+                Assert.False(Poslat.Checked)
+                Assert.False(Poslat.Enabled)
+            End Using
+        Finally
+            Value("DELETE FROM SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID=@ID", Partner)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Storno_RefusesAPaidInvoiceAndAnEmptyReason()
         Dim Zaplacena = Faktura()
