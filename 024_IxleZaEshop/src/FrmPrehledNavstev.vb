@@ -555,6 +555,8 @@ Public Class FrmPrehledNavstev
          Next
 
 
+         If SQLPeriod.Length = 0 Then SQLPeriod = "SELECT '' as PeriodName, 0 as Rok, 0 as Mesic WHERE 1 = 0 "
+
          SQLPeriod = "(" & SQLPeriod & ") as Period "
 
 
