@@ -227,11 +227,11 @@ Public Class Synaptic_Eshop_Prehled_Poptavky
 
     Public Sub Edit()
         Try
-            ' Any failure here, including no selected row or an empty ID_Produkt, is swallowed and
+            ' Any failure here, including no selected row or an empty ID_Produkt, is reported and
             ' nothing opens.
             Produkty.Skupina.GetNew.Open(CType(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "", Integer))
         Catch ex As Exception
-
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
@@ -275,7 +275,7 @@ Public Class Synaptic_Eshop_Prehled_Poptavky
             End Select
 
         Catch ex As Exception
-
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
