@@ -216,6 +216,18 @@ Public Class EmailTests
     End Sub
 
     <Fact>
+    Public Sub NewMessage_WithoutASenderAccountStaysOpen()
+        Core.NETCore.Communication.Email.Email.GetInterface.ShowNewMessage(New EmailMessage(Nothing, "zakaznik@example.cz", "Faktura", "text"))
+        Dim F = OpenForm(Of IxleZa.Email.frmSendEmail)()
+        Try
+            Assert.NotNull(ClickOK(F))
+            Assert.True(F.Visible)
+        Finally
+            F.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MultiMessage_SendsToTheCheckedRolesWithTheirSalutation()
         Using Server As New SmtpListener
             NewAccount(1, "admin@firma.cz", Server.Port)
@@ -277,6 +289,32 @@ Public Class EmailTests
                 Assert.Equal(2, Server.Messages.Count)
                 Dim Copy = Server.Messages.Single(Function(m) m.Key.Contains("admin@firma.cz"))
                 Assert.Contains("info@gama.cz", DecodedBody(Copy.Value))
+            Finally
+                F?.Dispose()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>A send again, after a mistyped address failed and was unchecked, skips the recipients already served.</summary>
+    <Fact>
+    Public Sub MultiMessage_ASendAgainSkipsTheServedRecipients()
+        Using Server As New SmtpListener
+            NewAccount(1, "admin@firma.cz", Server.Port)
+            Dim IDA = NewPartner("Delta s.r.o.")
+            Dim Recipients As New SortedList(Of String, PartnerContactInfo)
+            For Each C In {Contact(IDA, "info@delta.cz", True, False, False), Contact(IDA, "obchod.delta.cz", True, False, False)}
+                Recipients.Add(C.GUID, C)
+            Next
+            Core.NETCore.Communication.Email.Email.GetInterface.ShowNewMessage(New EmailMessage(Nothing, "", "Akce", "text"), Recipients)
+            Dim F = OpenForm(Of IxleZa.Email.frmSendMultiEmail)()
+            Try
+                Find(Of CheckBox)(F, "chkAdminCopy").Checked = False
+                Assert.NotNull(ClickOK(F))
+                Assert.True(F.Visible)
+                Find(Of UltraListView)(F, "lstPrijemci").Items.Cast(Of UltraListViewItem).Single(Function(i) CStr(i.Value) = "obchod.delta.cz").CheckState = CheckState.Unchecked
+                Assert.Null(ClickOK(F))
+                Assert.False(F.Visible)
+                Assert.Single(Server.Messages)
             Finally
                 F?.Dispose()
             End Try

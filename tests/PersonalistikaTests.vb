@@ -179,6 +179,27 @@ Public Class PersonalistikaTests
         End Try
     End Sub
 
+    ''' <summary>A stored foreign account, edited on the card and saved unchanged, keeps its bank.</summary>
+    <Fact>
+    Public Sub Zamestnanci_AForeignAccountSavedOnTheCardKeepsItsBank()
+        Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
+        Dim Banky = CInt(Value("INSERT INTO a_Ciselnik (CiselnikID, Val_1, Val_2) VALUES (1, N'Komerční banka', N'0100'); SELECT SCOPE_IDENTITY()"))
+        Dim Banka = CInt(Value("INSERT INTO a_Ciselnik (CiselnikID, Val_1) VALUES (53, N'Deutsche Bank'); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("INSERT INTO UZIVATELE_BankovniUcty (ID_Uzivatel, TypUctu, ID_Mena, ID_Banka, CisloUctu_Text) VALUES (@ID, 2, 2, " & Banka & ", N'DE89370400440532013000')", ID)
+            Using Karta As New Zamestnanci.frmZamestnanec(ID, False)
+                Karta.Show()
+                Application.DoEvents()
+                Dim Ucty = Find(Of Uzivatele_BankUcty)(Karta, "Uzivatele_BankUcty1")
+                Find(Of UltraGrid)(Ucty, "Grd").Rows(0).Selected = True
+                Dialogy(Sub() Nastroj(Ucty, "Edit"), Sub(Dlg) Klik(Find(Of Control)(Dlg, "BtnOK")))
+            End Using
+            Assert.Equal(Banka, CInt(Value("SELECT ID_Banka FROM UZIVATELE_BankovniUcty WHERE ID_Uzivatel=@ID", ID)))
+        Finally
+            Value("DELETE FROM UZIVATELE_BankovniUcty WHERE ID_Uzivatel=@ID; DELETE FROM a_Ciselnik WHERE ID IN (" & Banky & ", " & Banka & ")", ID)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ZamestnanciKontakty_ContactsEnteredOnTheCardAreShown()
         Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
