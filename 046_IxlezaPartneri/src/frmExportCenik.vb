@@ -159,7 +159,7 @@ Public Class frmExportCenik
             "		        isnull(SKLAD_Karty.MJSkladem,0.00) as MJSkladem  " & vbLf & _
             "FROM	    SKLAD_Produkty Skupiny with (nolock) " & vbLf & _
             "		        LEFT JOIN SKLAD_CIS_Nazvy with (nolock) ON SKLAD_CIS_Nazvy.ID = Skupiny.ID_Nazev  " & vbLf & _
-            "		        LEFT JOIN (SELECT SKLAD_Produkty.ID_Parent as ID_Skupina, sum((MJ_FIFO - MJ_Rezervace)) as MJSkladem " & _
+            "		        LEFT JOIN (SELECT SKLAD_Produkty.ID_Parent as ID_Skupina, sum((MJ_FIFO - isnull(MJ_Rezervace,0.00))) as MJSkladem " & _
                                 "FROM  SKLAD_Karty with (nolock) JOIN SKLAD_Produkty with (nolock) ON SKLAD_Karty.ID_Produkt=SKLAD_Produkty.ID " & _
                                 "GROUP BY SKLAD_Produkty.ID_Parent) SKLAD_Karty " & _
                                 "ON SKLAD_Karty.ID_Skupina = Skupiny.ID " & vbLf & _
@@ -335,7 +335,7 @@ Public Class frmExportCenik
             "FROM	    SKLAD_Produkty Skupiny with (nolock) " & vbLf & _
             "		        LEFT JOIN SKLAD_CIS_Nazvy with (nolock) ON SKLAD_CIS_Nazvy.ID = Skupiny.ID_Nazev  " & vbLf & _
             "		        LEFT JOIN SKLAD_Produkty Produkty with (nolock) ON Skupiny.ID = Produkty.ID_Parent  " & vbLf & _
-            "		        LEFT JOIN (SELECT ID_Produkt, sum((MJ_FIFO - MJ_Rezervace)) as MJSkladem FROM  SKLAD_Karty with (nolock) GROUP BY ID_Produkt) SKLAD_Karty ON SKLAD_Karty.ID_Produkt = Produkty.ID " & vbLf & _
+            "		        LEFT JOIN (SELECT ID_Produkt, sum((MJ_FIFO - isnull(MJ_Rezervace,0.00))) as MJSkladem FROM  SKLAD_Karty with (nolock) GROUP BY ID_Produkt) SKLAD_Karty ON SKLAD_Karty.ID_Produkt = Produkty.ID " & vbLf & _
             "		        LEFT JOIN SYSTEM_Kontakty Dodavatele with (nolock) ON Dodavatele.ID=Produkty.ID_Dodavatel  " & vbLf & _
             "		        LEFT JOIN SKLAD_CIS_Sortimenty with (nolock) ON SKLAD_CIS_Sortimenty.ID = Skupiny.ID_Sortiment  " & vbLf & _
             "		        LEFT JOIN SKLAD_CIS_Produktoveskupiny with (nolock) ON SKLAD_CIS_Produktoveskupiny.ID = Skupiny.ID_Podskupina " & vbLf & _
