@@ -211,7 +211,7 @@ Public Class ctlOrderRequests
      "			LEFT JOIN 					 " & _
      "			DOPRAVA_CIS_SkupinyDoprav ON DOPRAVA_CIS_SkupinyDoprav.ID=OBJEDNAVKY.ID_Doprava 		 " & _
      "			LEFT JOIN 		 " & _
-     "			(SELECT			Sum(MJ_FIFO-MJ_Rezervace) as Stav,  " & _
+     "			(SELECT			Sum(MJ_FIFO-isnull(MJ_Rezervace,0.00)) as Stav,  " & _
      "							SKLAD_Produkty.ID_Parent as ID_Skupina   " & _
      "			FROM			SKLAD_Produkty with (nolock)  " & _
      "							LEFT JOIN  " & _

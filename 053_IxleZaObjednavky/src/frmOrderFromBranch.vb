@@ -111,7 +111,7 @@ Public Class frmOrderFromBranch
     "					LEFT JOIN " & _
     "					DOPRAVA_CIS_SkupinyDoprav ON DOPRAVA_CIS_SkupinyDoprav.ID=OBJEDNAVKY.ID_Doprava " & _
     "		LEFT JOIN " & _
-    "		(SELECT MJ_FIFO-MJ_Rezervace as Stav, SKLAD_Produkty.ID_Parent as ID_Skupina , SKLAD_Karty.ID_Sklad  FROM SKLAD_Produkty with (nolock) LEFT JOIN SKLAD_Karty with (nolock) ON SKLAD_Produkty.ID=SKLAD_Karty.ID_Produkt LEFT JOIN PROVOZOVNY_CIS_Sklady ON PROVOZOVNY_CIS_Sklady.ID=SKLAD_Karty.ID_Sklad WHERE PROVOZOVNY_CIS_Sklady.ID_Level=1 AND SKLAD_Karty.ID_Sklad!=" & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & " ) SkladKarty " & _
+    "		(SELECT MJ_FIFO-isnull(MJ_Rezervace,0.00) as Stav, SKLAD_Produkty.ID_Parent as ID_Skupina , SKLAD_Karty.ID_Sklad  FROM SKLAD_Produkty with (nolock) LEFT JOIN SKLAD_Karty with (nolock) ON SKLAD_Produkty.ID=SKLAD_Karty.ID_Produkt LEFT JOIN PROVOZOVNY_CIS_Sklady ON PROVOZOVNY_CIS_Sklady.ID=SKLAD_Karty.ID_Sklad WHERE PROVOZOVNY_CIS_Sklady.ID_Level=1 AND SKLAD_Karty.ID_Sklad!=" & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad & " ) SkladKarty " & _
     "		LEFT JOIN " & _
     "		PROVOZOVNY_CIS_Sklady SkladyPobocky ON SkladyPobocky.ID= SkladKarty.ID_Sklad " & _
     "		ON SkladKarty.ID_Skupina = Skupiny.ID " & _

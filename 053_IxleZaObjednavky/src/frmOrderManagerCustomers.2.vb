@@ -152,8 +152,8 @@ Partial Public Class frmOrderManagerCustomers
             CommandStringSkladCurrent &= CommandStringItemIDs & " " & vbCrLf
             ' This lists stock at other branch warehouses, because the current warehouse is
             ' excluded through @IDSklad. The WHERE needs free stock (MJ_FIFO - MJ_Rezervace) above
-            ' zero and a level-1 warehouse. Rows with no stock card, or with NULL in either value,
-            ' are left out.
+            ' zero and a level-1 warehouse, a NULL reservation counting as 0. Rows with no stock
+            ' card, or with a NULL MJ_FIFO, are left out.
             CommandStringSkladCurrent &= " select " & _
 "	  OBJEDNAVKY_Polozky.ID as IDParent,  " & _
 "              isnull(Produkty.ID,-1) as IDProdukt  , " & _
@@ -199,7 +199,7 @@ Partial Public Class frmOrderManagerCustomers
 " 		    ON v_SKLAD_MinMax_Group_Season.ID_Skupina=Skupiny.ID AND v_SKLAD_MinMax_Group_Season.ID_Sklad = PROVOZOVNY_CIS_Sklady.ID "
             End If
             CommandStringSkladCurrent &= "WHERE			OBJEDNAVKY_Polozky.ID in (SELECT ID FROM @ItemIDs) " & _
-" AND (Sklad.MJ_FIFO - Sklad.MJ_Rezervace) > 0.0 AND PROVOZOVNY_CIS_Sklady.ID_Level=1 "
+" AND (Sklad.MJ_FIFO - isnull(Sklad.MJ_Rezervace,0.00)) > 0.0 AND PROVOZOVNY_CIS_Sklady.ID_Level=1 "
             If chkHideBranchUnderMin.Checked = True Then
                 ' The group's free stock summed per warehouse must be strictly above the seasonal
                 ' minimum. A total of 12 against a minimum of 10 shows, but 10 against 10 hides.

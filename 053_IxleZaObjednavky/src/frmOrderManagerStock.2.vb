@@ -341,7 +341,7 @@ Partial Public Class frmOrderManagerStock
                                             "Skupiny.ID IN (SELECT ID FROM @ItemIDs)  AND " & _
                                             "isnull(Karty.MJZustatek, 0.00) + isnull(Objednavky.MJObjednano, 0.00) < " & _
                                             IIf(optZobrazPodMaximem.Checked, " SKLAD_Produkty_MinMax.MJ_Max  	 ", " SKLAD_Produkty_MinMax.MJ_min  	 ") & _
-                                            " 	AND (Sklad.MJ_FIFO - Sklad.MJ_Rezervace) > 0.0 AND PROVOZOVNY_CIS_Sklady.ID_Level=1 "
+                                            " 	AND (Sklad.MJ_FIFO - isnull(Sklad.MJ_Rezervace,0.00)) > 0.0 AND PROVOZOVNY_CIS_Sklady.ID_Level=1 "
 
 #End Region
 
