@@ -219,6 +219,19 @@ Public Class ObjednavkyManagerTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub orderwizard_OffersAStoreWhoseCardHasNoReservationWritten()
+        SetClosing("0")
+        Dim IDSklad2 = CInt(Value("INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Stredisko, ID_Level, Number, Name, Archivace) VALUES (1, 1, N'T53', N'Test 053M sklad', 0); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, Minimum_MJ, Maximum_MJ) VALUES (1, @ID, 2, 5, 10)", IDProdukt)
+        ' MJ_Rezervace left null, as on a card that nothing has reserved from.
+        Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (" & IDSklad2 & ", @ID, 8, 90)", IDProdukt)
+        Using F = OpenStock()
+            Click(F, "btnRefresh")
+            Assert.Equal(IDSklad2, CInt(GroupRow(F).ChildBands(1).Rows.Cast(Of UltraGridRow).Single.Cells("ID_Sklad").Value))
+        End Using
+    End Sub
+
     ''' <summary>
     ''' The customer manager asks a supplier with an on-line service for its stock of the item
     ''' (OnlineWSLoader): GALLENEX's stand-in (stubs/GallenexWS) answers 7 pieces of the supplier's code.
