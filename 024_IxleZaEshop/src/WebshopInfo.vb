@@ -4,9 +4,9 @@ Imports Core.NETCore.UI
 Public Class WebshopInfo
 
     ''' <summary>
-    ''' Default range is the last month up to now. DateSerial rolls month 0 into December of the
-    ''' previous year, and a day the earlier month lacks spills forward: on 31 March the start
-    ''' becomes 3 March, or 2 March in a leap year.
+    ''' Default range is the last month up to now. AddMonths keeps the day within the target
+    ''' month: in January the start falls in December of the previous year, and on 31 March it
+    ''' becomes the last day of February.
     ''' </summary>
     Sub New()
 
@@ -14,7 +14,7 @@ Public Class WebshopInfo
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        AxFindBar1.FilterDateFrom = DateSerial(Now.Year, Now.Month - 1, Now.Day)
+        AxFindBar1.FilterDateFrom = Now.Date.AddMonths(-1)
         AxFindBar1.FilterDateTo = Now
     End Sub
 
