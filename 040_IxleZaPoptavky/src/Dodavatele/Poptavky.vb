@@ -199,9 +199,9 @@ Public Class Poptavky
     End Sub
 
     ''' <summary>
-    ''' The date filter defaults to one month back through now. DateSerial rolls overflow forward:
-    ''' from 31 March it gives 31 February, which becomes 3 March (2 March in a leap year). In
-    ''' January, month 0 becomes December of the previous year.
+    ''' The date filter defaults to one month back through now. AddMonths keeps the day within
+    ''' the target month: from 31 March it gives the last day of February. In January, the start
+    ''' falls in December of the previous year.
     ''' </summary>
     Public Sub New()
 
@@ -210,7 +210,7 @@ Public Class Poptavky
 
         ' Add any initialization after the InitializeComponent() call.
 
-        AxFindBar1.FilterDateFrom = DateSerial(Now.Year, Now.Month - 1, Now.Day)
+        AxFindBar1.FilterDateFrom = Now.Date.AddMonths(-1)
         AxFindBar1.FilterDateTo = Now()
         ' Pairs are column:caption separated by semicolons. Column names must match the SELECT
         ' aliases.

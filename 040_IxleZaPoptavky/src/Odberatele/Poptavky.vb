@@ -377,9 +377,9 @@ Public Class Poptavky
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
 
-        ' DateSerial normalises out-of-range parts. In January, month 0 becomes December of the
-        ' previous year. A day of 31 against a 30-day month rolls into the next month.
-        Me.AxFindBar1.FilterDateFrom = DateSerial(Now.Year, Now.Month - 1, Now.Day)
+        ' AddMonths keeps the day within the target month. In January, the start falls in December
+        ' of the previous year. A day of 31 against a 30-day month becomes the 30th.
+        Me.AxFindBar1.FilterDateFrom = Now.Date.AddMonths(-1)
         ' Now includes the time of day.
         Me.AxFindBar1.FilterDateTo = Now()
         ' These are semicolon-separated "column:caption" pairs. Column names must match the SELECT
