@@ -126,7 +126,7 @@ Public Class Nabidky
     ''' <summary>The date filter starts one month back and ends now.</summary>
     Public Sub New()
         InitializeComponent()
-        AxFindBar1.FilterDateFrom = DateSerial(Now.Year, Now.Month - 1, Now.Day)
+        AxFindBar1.FilterDateFrom = Now.Date.AddMonths(-1)
         AxFindBar1.FilterDateTo = Now()
         AxFindBar1.Init_FindBar("Odberatel:Odběratel;Stredisko:Středisko;Zavedl:Zavedl;Vyrizuje:Vyřizuje;Pripad:Obchodní případ;Poznamka:Poznámka", "<ALL>", "Datum:Datum zavedení", "Datum")
     End Sub
