@@ -191,9 +191,9 @@ Public Class DB_FIN_Obdobi_ObratZnacky_Celkovy
             ' The second argument is the value used when the key has no stored value. These
             ' defaults differ from the property initializers, e.g. ViewProfit.
             MonthsBack = GetValueInteger("MonthsBack", 0)
-            ' DateSerial rolls over out-of-range parts: in January month 0 becomes December of the
-            ' previous year, and on 31 March it gives 31 February, which becomes early March.
-            DateFrom = GetValueDate("DateFrom", DateSerial(Now.Year, Now.Month - 1, Now.Day))
+            ' AddMonths keeps the day within the target month: in January the start falls in
+            ' December of the previous year, and on 31 March it becomes the last day of February.
+            DateFrom = GetValueDate("DateFrom", Now.Date.AddMonths(-1))
             DateTo = GetValueDate("DateTo", DateSerial(Now.Year, Now.Month, Now.Day))
             PeriodType = GetValueInteger("PeriodType", False)
             ViewProfit = GetValueBoolean("ViewProfit", True)

@@ -390,9 +390,9 @@ Public Class DB_FIN_Obdobi_ObratZnacky_Celkovy_Obchodnik
         ''' </summary>
         Public Overrides Sub OnLoadCustom()
             MonthsBack = GetValueInteger("MonthsBack", 0)
-            ' DateSerial rolls month 0 back to December. In January this default becomes the same
-            ' day in December of the previous year.
-            DateFrom = GetValueDate("DateFrom", DateSerial(Now.Year, Now.Month - 1, Now.Day))
+            ' In January this default becomes the same day in December of the previous year;
+            ' AddMonths keeps the day within the target month.
+            DateFrom = GetValueDate("DateFrom", Now.Date.AddMonths(-1))
             DateTo = GetValueDate("DateTo", DateSerial(Now.Year, Now.Month, Now.Day))
 
             ' Enums are stored as integers, so reordering PeriodSelectionType, TurnoverTypes or

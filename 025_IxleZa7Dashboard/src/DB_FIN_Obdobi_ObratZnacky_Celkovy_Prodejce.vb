@@ -383,9 +383,9 @@ Partial Public Class DB_FIN_Obdobi_ObratZnacky_Celkovy_Prodejce
 
         Public Overrides Sub OnLoadCustom()
             MonthsBack = GetValueInteger("MonthsBack", 0)
-            ' DateSerial rolls out-of-range parts over. In January month 0 becomes December of the
-            ' previous year, and on 31 March it gives 2 or 3 March.
-            DateFrom = GetValueDate("DateFrom", DateSerial(Now.Year, Now.Month - 1, Now.Day))
+            ' AddMonths keeps the day within the target month. In January the start falls in
+            ' December of the previous year, and on 31 March it gives 28 or 29 February.
+            DateFrom = GetValueDate("DateFrom", Now.Date.AddMonths(-1))
             DateTo = GetValueDate("DateTo", DateSerial(Now.Year, Now.Month, Now.Day))
             ' The enum is stored as its integer value.
             PeriodType = GetValueInteger("PeriodType", PeriodSelectionType.Months)

@@ -295,9 +295,9 @@ Public Class DB_FIN_Obdobi_ObratZnacky_Obchodnik
         Overrides Sub OnLoadCustom()
 
             MonthsBack = GetValueInteger("MonthsBack", 0)
-            ' DateSerial rolls the month over. Month 1 minus one gives December of the previous
-            ' year, and a day past the month's end moves into the next month.
-            DateFrom = GetValueDate("DateFrom", DateSerial(Now.Year, Now.Month - 1, Now.Day))
+            ' AddMonths rolls the month over. Month 1 minus one gives December of the previous
+            ' year, and a day the earlier month lacks becomes its last day.
+            DateFrom = GetValueDate("DateFrom", Now.Date.AddMonths(-1))
             DateTo = GetValueDate("DateTo", DateSerial(Now.Year, Now.Month, Now.Day))
 
             ' PeriodType and PartnerSummaryType are stored as integers and converted back to their

@@ -178,9 +178,9 @@ Public Class DB_WHS_GPH_Nakup_Dodavatele_Mesic
 
         Public Overrides Sub OnLoadCustom()
             Me.MonthsBack = GetValueInteger("MonthsBack", 0)
-            ' DateSerial rolls an out-of-range month or day over, so on 15 January this gives 15
-            ' December of the previous year, and on 31 March it gives 3 March.
-            Me.DateFrom = GetValueDate("DateFrom", DateSerial(Now.Year, Now.Month - 1, Now.Day))
+            ' AddMonths keeps the day within the target month, so on 15 January this gives 15
+            ' December of the previous year, and on 31 March the last day of February.
+            Me.DateFrom = GetValueDate("DateFrom", Now.Date.AddMonths(-1))
             Me.DateTo = GetValueDate("DateTo", DateSerial(Now.Year, Now.Month, Now.Day))
             PeriodType = GetValueInteger("PeriodType", PeriodSelectionType.LastPeriodSelection)
             ChartType = GetValueInteger("ChartType", Infragistics.UltraChart.Shared.Styles.ChartType.PieChart)

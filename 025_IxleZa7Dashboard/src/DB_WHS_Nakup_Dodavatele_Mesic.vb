@@ -181,9 +181,9 @@ Public Class DB_WHS_Nakup_Dodavatele_Mesic
             ' show, and the minimum turnover is 100.
             MonthsBack = GetValueInteger("MonthsBack", 0)
 
-            ' DateSerial normalises its arguments. In January, month 0 becomes December of the
-            ' previous year.
-            DateFrom = GetValueDate("DateFrom", DateSerial(Now.Year, Now.Month - 1, Now.Day))
+            ' AddMonths keeps the day within the target month. In January, the start falls in
+            ' December of the previous year.
+            DateFrom = GetValueDate("DateFrom", Now.Date.AddMonths(-1))
             DateTo = GetValueDate("DateTo", DateSerial(Now.Year, Now.Month, Now.Day))
             PeriodType = GetValueInteger("PeriodType", 0)
 
