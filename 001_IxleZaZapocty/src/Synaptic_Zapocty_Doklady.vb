@@ -241,19 +241,19 @@ Public Class Synaptic_Zapocty_Doklady
 
         Select Case iTypZobrazeni
             Case Enums.TypDkl.PrijataPlatba
-                ' The range runs from one month back to now. In January the month becomes 0, which
-                ' DateSerial rolls back to December of the previous year. On the 31st of a month
-                ' following a shorter one, the day overflows into the next month. Only the
-                ' received-payment list passes the unpaid filter and the whole-document option.
+                ' The range runs from one month back to now. In January it starts in December of
+                ' the previous year. On the 31st of a month following a shorter one, it starts on
+                ' that month's last day. Only the received-payment list passes the unpaid filter
+                ' and the whole-document option.
                 arr = Core.NETCore.Doklady.UI.ListGroup(iIDKontakt, , True, True, True, _
                                                    False, True, True, _
-                                                   DateSerial(Now.Year, Now.Month - 1, Now.Day), Now,
+                                                   Now.Date.AddMonths(-1), Now,
                                                    Doklady.Vydane.Enums.StavUhrady.Neuhrazeno, Core.GrmGetDoklady.ZobrazeniDodacichListu.CelyDoklad)
 
             Case Enums.TypDkl.VydanaPlatba
                 arr = Core.NETCore.Doklady.UI.ListGroup(iIDKontakt, , True, True, True, _
                                                    False, True, True, _
-                                                   DateSerial(Now.Year, Now.Month - 1, Now.Day), Now)
+                                                   Now.Date.AddMonths(-1), Now)
         End Select
 
         ' Cancelling the picker returns an empty list, and then nothing is saved or reloaded.
