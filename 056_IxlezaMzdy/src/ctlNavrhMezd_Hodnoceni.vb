@@ -15,10 +15,10 @@ Public Class ctlNavrhMezd_Hodnoceni
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
 
-        ' Month - 1 rolls back across the year boundary, so in January this gives month 12 of the
-        ' previous year, and the next line gives the matching year.
-        AxFindBar1.UCTMesic = DateSerial(Now.Year, Now.Month - 1, Now.Day).Month
-        AxFindBar1.UCTRok = DateSerial(Now.Year, Now.Month - 1, Now.Day).Year
+        ' AddMonths(-1) rolls back across the year boundary, so in January this gives month 12 of
+        ' the previous year, and the next line gives the matching year.
+        AxFindBar1.UCTMesic = Now.Date.AddMonths(-1).Month
+        AxFindBar1.UCTRok = Now.Date.AddMonths(-1).Year
 
         ' Add any initialization after the InitializeComponent() call.
     End Sub

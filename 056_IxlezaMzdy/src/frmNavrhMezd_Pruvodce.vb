@@ -16,8 +16,8 @@ Public Class frmNavrhMezd_Pruvodce
 
         ' Add any initialization after the InitializeComponent() call.
         Core.Periody.UI.SeznamRoku(Me.cboRok, Now.Year, False)
-        ' Preselects the previous month; in January, month 0 rolls over to 12.
-        Core.Periody.UI.SeznamMesicu(Me.cboMesic, DateSerial(Now.Year, Now.Month - 1, Now.Day).Month, False, True)
+        ' Preselects the previous month; in January, that is 12.
+        Core.Periody.UI.SeznamMesicu(Me.cboMesic, Now.Date.AddMonths(-1).Month, False, True)
 
         SetTlacitka()
 
