@@ -502,17 +502,8 @@ Public Class ImportPrijDodListyGALLENEX
                 ' If the GallenexLogin or GallenexPassword attribute is missing, the error is passed
                 ' on to the Catch below and no fetch runs. An empty configuration still runs the
                 ' fetch with the previous values, which are Nothing on the first fetch.
-                Try
-                    Login = doc.SelectSingleNode("Configuration").Attributes("GallenexLogin").Value
-                Catch
-                    Throw
-                End Try
-
-                Try
-                    Password = doc.SelectSingleNode("Configuration").Attributes("GallenexPassword").Value
-                Catch
-                    Throw
-                End Try
+                Login = doc.SelectSingleNode("Configuration").Attributes("GallenexLogin").Value
+                Password = doc.SelectSingleNode("Configuration").Attributes("GallenexPassword").Value
 
             End If
 

@@ -220,8 +220,6 @@ Public Class ctlMenuTree
             myCmd.CommandText = "DELETE SHOP_Menu WHERE ID=@ID"
             myCmd.Parameters.AddWithValue("@ID", IDMenu)
             myCmd.ExecuteNonQuery()
-        Catch
-            Throw
         Finally
             Core.NETCore.Database.Close(myCmd)
         End Try

@@ -869,8 +869,6 @@ Public Class ctlVratky
                 tsoup.Dispose()
             End If
 
-        Catch ex As Exception
-            Throw
         Finally
             Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress()
         End Try
@@ -889,8 +887,6 @@ Public Class ctlVratky
                                     "'" & Core.NETCore.Database.CorrectSQLString(DatumNakup, 100) & "', " & _
                                     "'" & Core.NETCore.Database.CorrectSQLString(DokladDodavatele, 100) & "'  ) "
             cmd.ExecuteNonQuery()
-        Catch
-            Throw
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
