@@ -89,19 +89,19 @@ Public Class FrmOdmenySeznam
                             ' child band.
                             DTBL.Relations.Add("Relace" & i, _
                             DTBL.Tables("Tbl" & i - 1).Columns("ID"), _
-                            DTBL.Tables("Tbl" & i).Columns("ID_Parent"))
+                            DTBL.Tables("Tbl" & i).Columns("ID_Parent"), False)
                         Else
                             ' Without the archive option, only users with a
                             ' PERSONALISTIKA_PracovniPomer row where Aktivni = 1 are listed. A
-                            ' user with several such rows comes back once per row.
-                            sSqlSelect = "SELECT Uzivatele.ID_Stredisko,Uzivatele.ID_Parent,Uzivatele.Expanded, Uzivatele.ID, Uzivatele.ID_Level, LTRIM(ISNULL(dbo.UZIVATELE.Titul_Pred, '') + N' ' + ISNULL(dbo.UZIVATELE.Jmeno, '') + N' ' + ISNULL(dbo.UZIVATELE.Prijmeni, '') + N' ' + ISNULL(dbo.UZIVATELE.Titul_Za, '')) as Jmeno from UZIVATELE INNER JOIN PERSONALISTIKA_PracovniPomer ON UZIVATELE.ID = PERSONALISTIKA_PracovniPomer.ID_Zamestnanec WHERE   UZIVATELE.ID_Level =@Level AND PERSONALISTIKA_PracovniPomer.Aktivni = 1"
+                            ' user with several such rows comes back once.
+                            sSqlSelect = "SELECT Uzivatele.ID_Stredisko,Uzivatele.ID_Parent,Uzivatele.Expanded, Uzivatele.ID, Uzivatele.ID_Level, LTRIM(ISNULL(dbo.UZIVATELE.Titul_Pred, '') + N' ' + ISNULL(dbo.UZIVATELE.Jmeno, '') + N' ' + ISNULL(dbo.UZIVATELE.Prijmeni, '') + N' ' + ISNULL(dbo.UZIVATELE.Titul_Za, '')) as Jmeno from UZIVATELE WHERE   UZIVATELE.ID_Level =@Level AND EXISTS (SELECT 1 FROM PERSONALISTIKA_PracovniPomer WHERE UZIVATELE.ID = PERSONALISTIKA_PracovniPomer.ID_Zamestnanec AND PERSONALISTIKA_PracovniPomer.Aktivni = 1)"
                             ar = New SqlDataAdapter(sSqlSelect, Database.Connection)
                             ar.SelectCommand.Parameters.AddWithValue("@Level", i)
                             ar.Fill(DTBL, "Tbl" & i)
                             Database.Close(ar)
                             DTBL.Relations.Add("Relace" & i, _
                             DTBL.Tables("Tbl" & i - 1).Columns("ID"), _
-                            DTBL.Tables("Tbl" & i).Columns("ID_Parent"))
+                            DTBL.Tables("Tbl" & i).Columns("ID_Parent"), False)
                         End If
 
                     Catch
@@ -162,8 +162,8 @@ Public Class FrmOdmenySeznam
 
     Private Function GetPocetUrovni() As Integer
 
-        ' This is the count of distinct ID_Level values, not their maximum.
-        Dim SQL As String = "SELECT count(ID_Level) as cid from (SELECT ID_Level from UZIVATELE GROUP BY ID_Level) DTBLX  "
+        ' This is the highest ID_Level value.
+        Dim SQL As String = "SELECT max(ID_Level) as cid from UZIVATELE  "
         Dim cmd As New SqlCommand(SQL, Database.Connection)
         Dim rs As SqlDataReader
 
