@@ -88,9 +88,9 @@ Public Class FrmZamek
             Case Windows.Forms.DialogResult.Yes
                 If Validate_Odemk() Then Ulozit_Odemk() Else e.Cancel = True
             Case Windows.Forms.DialogResult.Cancel, Windows.Forms.DialogResult.Retry, Windows.Forms.DialogResult.Ignore
-                Me.Close()
+                e.Cancel = False
             Case Else
-                Me.Close()
+                e.Cancel = False
         End Select
 
     End Sub
