@@ -61,7 +61,7 @@ Public Class AX_KalendarRok
 
         _updating = True
 
-        Dim frm As frm_Svatek_Edit = New frm_Svatek_Edit(0, 0L, Year, Month, Day, _dts)
+        Using frm As frm_Svatek_Edit = New frm_Svatek_Edit(0, 0L, Year, Month, Day, _dts)
 
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Application.DoEvents()
@@ -79,6 +79,7 @@ Public Class AX_KalendarRok
             'Nacteme znovu mesice
             InitAXChilds(_year)
         End If
+        End Using
 
         _updating = False
     End Sub
