@@ -127,7 +127,7 @@ Public Class AX_SeznamSvatku
                 If Me.Grd.Rows(i).Cells("ID").Text = ID Then
                     Grd.Rows(i).Activated = True
                     Grd.Rows(i).Selected = True
-                    Exit Sub
+                    Exit For
                 End If
             Next
         Else
@@ -157,7 +157,7 @@ Public Class AX_SeznamSvatku
                     If Me.Grd.Rows(i).Cells("ID").Text = ID Then
                         Grd.Rows(i).Activated = True
                         Grd.Rows(i).Selected = True
-                        Exit Sub
+                        Exit For
                     End If
                 Next
             End If
