@@ -51,9 +51,11 @@ Public Class frm_Kalendar
 
     Private Sub btnSetSvatky_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetSvatky.Click
         ' Holidays are generated before the calendar is rebuilt, so the new days show at once.
-        Personalistika.Svatky.Fncs.Svatky_Generuj(CInt(cboYear.Value))
-        AX_KalendarRok1.Kill()
-        AX_KalendarRok1.Init(CInt(cboYear.Value), -1)
+        If Not IsNothing(cboYear.Value) Then
+            Personalistika.Svatky.Fncs.Svatky_Generuj(CInt(cboYear.Value))
+            AX_KalendarRok1.Kill()
+            AX_KalendarRok1.Init(CInt(cboYear.Value), -1)
+        End If
     End Sub
 
     Private Sub btnCisSvatky_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCisSvatky.Click
