@@ -156,7 +156,7 @@ Public Class AX_DruhPrace_Seznam
                     Grd.Rows(i).Activated = True
                     Grd.Rows(i).Selected = True
 
-                    Exit Sub
+                    Exit For
                 End If
             Next i
         Else
@@ -188,7 +188,7 @@ Public Class AX_DruhPrace_Seznam
                         Grd.Rows(i).Activated = True
                         Grd.Rows(i).Selected = True
 
-                        Exit Sub
+                        Exit For
                     End If
                 Next i
             End If
@@ -237,10 +237,12 @@ Public Class AX_DruhPrace_Seznam
             dataAdapterCommon.SelectCommand.Parameters.AddWithValue("@Poradi", poradi1)
             dataAdapterCommon.SelectCommand.Parameters.AddWithValue("@ID", Grd.Rows(actual_active - 1).Cells("ID").Value)
             dataAdapterCommon.SelectCommand.ExecuteNonQuery()
+            NETCore.Database.Close(dataAdapterCommon)
             dataAdapterCommon = New SqlDataAdapter("UPDATE PRACOVNIVYKAZY_DruhPrace SET Poradi = @Poradi WHERE ID = @ID", NETCore.Database.Connection)
             dataAdapterCommon.SelectCommand.Parameters.AddWithValue("@Poradi", poradi2)
             dataAdapterCommon.SelectCommand.Parameters.AddWithValue("@ID", Grd.Rows(actual_active).Cells("ID").Value)
             dataAdapterCommon.SelectCommand.ExecuteNonQuery()
+            NETCore.Database.Close(dataAdapterCommon)
 
             ' The reload is ordered by Poradi, so the moved entry now sits one index higher and is
             ' selected there.
