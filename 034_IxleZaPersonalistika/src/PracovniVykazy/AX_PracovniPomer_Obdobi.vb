@@ -169,6 +169,7 @@ Public Class AX_PracovniPomer_Obdobi
     Private Sub cboPracovniPomery_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPracovniPomery.ValueChanged
         ' Replaces the stored contract, so Fill and later AX_GridClick events use the newly chosen
         ' contract.
+        If cboPracovniPomery.SelectedItem Is Nothing Then Exit Sub
         _IDPracovniPomer = CInt(cboPracovniPomery.SelectedItem.DataValue)
         Fill()
     End Sub
