@@ -257,6 +257,8 @@ Public Class AX_UkoloveListy
             ' Reloading replaces every grid row, so the edited day is found again by its ID and
             ' selected once more.
             If Form_Edit.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Form_Edit.Dispose ()
+                Form_Edit = Nothing
                 Nacist (_dts, _month, _year, _user, _idpp)
 
                 For i As Long = 0 To Grd.Rows.Count - 1
@@ -615,6 +617,7 @@ Public Class AX_UkoloveListy
                 Form_Print = New Tisk_VykazPrace()
                 Form_Print.Nacist (_user, _month, _year)
                 Form_Print.ShowDialog ()
+                Form_Print.Dispose ()
         End Select
 
 
