@@ -17,6 +17,7 @@ Public Class AX_UkoloveListyDatum
         Dim cm = New SqlClient.SqlCommand("SELECT Spravce_PV FROM UZIVATELE WHERE ID=@ID", NETCore.Database.Connection)
         cm.Parameters.AddWithValue("@ID", UserID)
         Dim dr As SqlClient.SqlDataReader = cm.ExecuteReader
+        Try
         ' With no matching user row, cboUser stays empty and ValueUser returns -1.
         If dr.Read = True Then
             ' Appending an empty string makes a NULL column read as 0, so a missing flag gets the
@@ -28,7 +29,9 @@ Public Class AX_UkoloveListyDatum
             End If
         End If
 
-        NETCore.Database.Close(dr, cm)
+        Finally
+            NETCore.Database.Close(dr, cm)
+        End Try
         ' Cleared only here: until Init finishes, and forever if it is never called, value changes
         ' raise no events.
         _init = False
