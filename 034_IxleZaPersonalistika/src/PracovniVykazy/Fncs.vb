@@ -505,10 +505,7 @@ Public Class Fncs
     ''' 1005.
     ''' </summary>
     Public Shared Function GetTimeNumber(ByVal dt As Date) As Integer
-        Dim ar() As String
-        ar = Split(dt, " ")
-        ar = Split(ar(1), ":")
-        GetTimeNumber = CInt(ar(0)) * 60 + CInt(ar(1))
+        GetTimeNumber = dt.Hour * 60 + dt.Minute
     End Function
 
     Public Shared Function GetTimeString(ByVal dtn As Integer) As String
@@ -579,7 +576,7 @@ Public Class Fncs
         Dim Arr() As Integer
         Dim i, j As Integer
 
-        sdo = New SqlDataAdapter("SELECT ID, ISNULL(dbo.UZIVATELE.Prijmeni, '') + N' ' + ISNULL(dbo.UZIVATELE.Jmeno, '') AS tJmeno FROM UZIVATELE WHERE ID=" & IDUzivatel & " ORDER BY Prijmeni", NETCore.Database.Connection)
+        sdo = New SqlDataAdapter("SELECT ID, ISNULL(dbo.UZIVATELE.Prijmeni, '') + N' ' + ISNULL(dbo.UZIVATELE.Jmeno, '') AS tJmeno FROM UZIVATELE ORDER BY Prijmeni", NETCore.Database.Connection)
         d = New DataSet
         sdo.Fill(d)
         NETCore.Database.Close(sdo)
@@ -658,7 +655,7 @@ Public Class Fncs
             If d.Tables(0).Rows.Count > 0 Then
                 For i = 0 To d.Tables(0).Rows.Count - 1
                     For ii = 0 To rw.Count - 1
-                        If rw(ii)("Funkce") = d.Tables(0).Rows(i)("ID") Then
+                        If Not IsDBNull(rw(ii)("Funkce")) AndAlso rw(ii)("Funkce") = d.Tables(0).Rows(i)("ID") Then
                             If Arr Is Nothing Then
                                 ReDim Arr(0)
                             Else
@@ -709,6 +706,7 @@ Public Class Fncs
 
             Next
         Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
         Finally
             NETCore.Database.Close(cmd)
@@ -732,6 +730,7 @@ Public Class Fncs
 
             Next
         Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
         Finally
             NETCore.Database.Close(cmd)
@@ -755,6 +754,7 @@ Public Class Fncs
             cmd.CommandText = "UPDATE PRACOVNIVYKAZY_UkoloveListy SET ID_Zamestnanec = " & UserID & ", Rok = " & Year & ", Mesic = " & Month & ", Den = " & Day & ", Datum = '" & Den & "', Locked = " & CInt(Locked) & ", PraceSpec = '', OpusteniAno = 0, DruhPrace = " & DruhPrace & " WHERE ID = " & ID
             cmd.ExecuteNonQuery()
         Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
         Finally
             NETCore.Database.Close(cmd)
@@ -860,7 +860,7 @@ Public Class Fncs
             d = Nothing
 
         Catch Ex As Exception
-
+            NETCore.UI.ErrorHandler.HandleErr(Ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             NETCore.Database.Close(sdo)
             sdo = Nothing
@@ -979,6 +979,7 @@ Public Class Fncs
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 
         Finally
             NETCore.Database.Close(cmd)
