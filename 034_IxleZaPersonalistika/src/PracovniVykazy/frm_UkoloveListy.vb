@@ -61,8 +61,9 @@ Public Class frm_UkoloveListy
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim frm As New Kalendar.frm_Kalendar(2005, 1)
-        frm.ShowDialog()
+        Using frm As New Kalendar.frm_Kalendar(2005, 1)
+            frm.ShowDialog()
+        End Using
     End Sub
 
 
