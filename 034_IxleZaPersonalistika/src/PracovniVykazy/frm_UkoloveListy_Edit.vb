@@ -401,7 +401,7 @@ Public Class frm_UkoloveListy_Edit
                         obj.SelectAll()
                         Return False
                     Else
-                        If IsNumeric(casneSplnene(1).Trim.Length <> 2) = False Then
+                        If casneSplnene(1).Trim.Length <> 2 Then
                             Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(528), MsgBoxStyle.Exclamation, "Úkolový list", "") 'Nelze uložit data, protože časové zadání nemá správný formát!
                             obj.Select()
                             obj.SelectAll()
