@@ -51,7 +51,7 @@ Public Class Fncs
                 .AddWithValue("@Datum", datum)
                 .AddWithValue("@ID", ID)
             End With
-            xdb.SelectCommand.ExecuteNonQuery() : Database.Close(databs)
+            xdb.SelectCommand.ExecuteNonQuery() : Database.Close(xdb)
         Next
         databs.Dispose()
         databs = Nothing
