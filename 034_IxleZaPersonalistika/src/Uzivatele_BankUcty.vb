@@ -123,7 +123,7 @@ Public Class Uzivatele_BankUcty
 
         ' The prefix is joined with a dash. For example, prefix "19" and number "123456" display
         ' as "19-123456".
-        If Trim(e.Row.Cells("CisloUctu_Predcisli").Value & "") <> "" Then e.Row.Cells("CisloUctu_Text").Value = e.Row.Cells("CisloUctu_Predcisli").Value & "-" & e.Row.Cells("CisloUctu_Text").Value
+        If Not e.ReInitialize AndAlso Trim(e.Row.Cells("CisloUctu_Predcisli").Value & "") <> "" Then e.Row.Cells("CisloUctu_Text").Value = e.Row.Cells("CisloUctu_Predcisli").Value & "-" & e.Row.Cells("CisloUctu_Text").Value
 
     End Sub
 
@@ -249,6 +249,7 @@ Public Class Uzivatele_BankUcty
         If Dlg.ShowDialog() = DialogResult.OK Then
             Call Nacist()
             Grd.Rows(iOL).Selected = True
+            Set_Tlacitka()
         End If
 
     End Sub
