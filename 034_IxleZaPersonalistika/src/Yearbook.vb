@@ -633,7 +633,7 @@ Public Class Yearbook
         'Počet svátků které budou načtený
         d = New SqlDataAdapter("SELECT * FROM KALENDAR_Svatky WHERE Rok = " & Year & " AND Datum IS NOT NULL ORDER BY Mesic, Den", Database.Connection)
 
-        ' Any failure here is swallowed. The year is then built without holidays, or with only the
+        ' Any failure here is reported in a message box. The year is then built without holidays, or with only the
         ' rows read before the error. Unread slots keep Year 0 and never match _year.
         Try
             ds = New DataSet
@@ -665,6 +665,7 @@ Public Class Yearbook
                 Next
             End If
         Catch
+            UI.MsgboxTranslated("Selhalo načtení svátků z databáze. ", MsgBoxStyle.Critical, "Yearbook module error", "")
         Finally
             Database.Close(d)
         End Try
@@ -677,14 +678,14 @@ Public Class Yearbook
 
         CreateDay = Nothing
         IsH = Nothing
-        ' DayDate drives the weekday, day-of-year and holiday fields. CurrentDate below is parsed
-        ' separately from day.month.year text by CDate, which uses the current culture.
+        ' DayDate drives the weekday, day-of-year and holiday fields. CurrentDate below is built
+        ' separately from the numeric parts, independent of the current culture.
         DayDate = CDate(Year & "-" & Month & "-" & Day)
 
         'Nastavení dne v měsíci
         CreateDay.DayOfMonth = Day
         'Nastavení aktuálního data 
-        CreateDay.CurrentDate = CDate(Day & "." & Month & "." & Year)
+        CreateDay.CurrentDate = New Date(Year, Month, Day)
         'Nastavení dne v roce
         CreateDay.DayOfYear = DayDate.DayOfYear
         'Nastavení dne v týdnu
