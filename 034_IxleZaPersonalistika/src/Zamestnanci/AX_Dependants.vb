@@ -110,9 +110,10 @@ Public Class AX_Dependants
     End Sub
     Private Sub Grd_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grd.DoubleClick
         Try
-            ' Errors from the edit dialog are swallowed here.
+            ' Errors from the edit dialog are shown to the user here.
             If Grd.Selected.Rows.Count = 1 Then fncEdit()
         Catch
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
     Sub fncAdd()
