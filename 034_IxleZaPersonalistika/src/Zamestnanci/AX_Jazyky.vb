@@ -105,6 +105,7 @@ Public Class AX_Jazyky
         Try
             If Grd.Selected.Rows.Count = 1 Then Call fncEdit()
         Catch
+            MsgboxTranslated(Err.Description)
         End Try
     End Sub
 #End Region
@@ -126,7 +127,7 @@ Public Class AX_Jazyky
                 If Grd.Rows(X).Cells("ID").Text = ID_Seznamy Then
                     Grd.Rows(X).Activated = True
                     Grd.Rows(X).Selected = True
-                    Exit Sub
+                    Exit For
                 End If
             Next X
         Else
@@ -152,7 +153,7 @@ Public Class AX_Jazyky
                     If Grd.Rows(X).Cells("ID").Text = ID_OSOBA Then
                         Grd.Rows(X).Activated = True
                         Grd.Rows(X).Selected = True
-                        Exit Sub
+                        Exit For
                     End If
                 Next X
             End If
