@@ -204,7 +204,8 @@ Public Class AX_Kontakt
             If Grd.Selected.Rows.Count = 1 Then
                 Edit_Konatkt()
             End If
-        Catch
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
     End Sub
 
@@ -218,9 +219,9 @@ Public Class AX_Kontakt
         ' Blank or whitespace-only contacts are ignored and nothing is written.
         If Trim(Kontakt) = "" Then Exit Sub
         Dim _da As SqlDataAdapter
-        Dim Sql As String = "UPDATE UZIVATELE_Kontakty SET KontaktID = " & _ID & ", TypKontaktuID = 421, ObsahKontaktu = @ObsahKontaktu, Popis = '', " & _
+        Dim Sql As String = "UPDATE UZIVATELE_Kontakty SET OsobaID = " & _ID & ", TypKontaktuID = " & ID_Typ & ", ObsahKontaktu = @ObsahKontaktu, Popis = '', " & _
         "Je_Hlavni = 0, ObsahKontaktu_Unicode = @ObsahKontaktu_Unicode" & _
-        " WHERE ID = " & NETCore.Database.NewID("SYSTEM_KONTAKTY_SeznamKontaktu")
+        " WHERE ID = " & NETCore.Database.NewID("UZIVATELE_Kontakty")
         _da = New SqlDataAdapter(Sql, NETCore.Database.Connection)
         _da.SelectCommand.Parameters.AddWithValue("@ObsahKontaktu", Trim(Kontakt))
         _da.SelectCommand.Parameters.AddWithValue("@ObsahKontaktu_Unicode", Utils.UtilsString.Normalize(Kontakt))
@@ -253,6 +254,7 @@ Public Class AX_Kontakt
                 'Selhalo ukladani, musime smazat prazdny zaznam
                 NETCore.Database.DeleteRecord("UZIVATELE_Kontakty", _NewID, False, "")
             End If
+            frm.Dispose()
 
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
@@ -269,11 +271,13 @@ Public Class AX_Kontakt
         ' selection; the same position is selected again afterwards. This needs a selected row,
         ' and Edit is enabled only while one is.
         Dim Index As Integer = Grd.Selected.Rows(0).Index   'Po načtení gridu, protože obsahuje změny
-        Dim frm As New frm_Kontakt_Edit(CInt(Grd.Selected.Rows(0).Cells("ID").Value))
-        If frm.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            Nacist()
-            Grd.Rows(Index).Selected = True
-        End If
+        Using frm As New frm_Kontakt_Edit(CInt(Grd.Selected.Rows(0).Cells("ID").Value))
+            If frm.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                Nacist()
+                Grd.Rows(Index).Selected = True
+                Set_Tlacitka()
+            End If
+        End Using
 
     End Sub
     ''' <summary>
