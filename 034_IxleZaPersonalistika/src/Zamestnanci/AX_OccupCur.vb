@@ -120,6 +120,7 @@ Public Class AX_OccupCur
             dah.SelectCommand.Parameters.AddWithValue("@ID", nID)
             dah.SelectCommand.ExecuteNonQuery() : Core.NETCore.Database.Close(dah)
         End If
+        add.Dispose()
     End Sub
     Public Sub fncEdit()
         If Grd.Selected.Rows.Count <> 1 Then Exit Sub
@@ -132,7 +133,7 @@ Public Class AX_OccupCur
                 If Grd.Rows(i).Cells("ID").Text = nID Then
                     Grd.Rows(i).Activated = True
                     Grd.Rows(i).Selected = True
-                    Exit Sub
+                    Exit For
                 End If
             Next
         End If
