@@ -163,8 +163,8 @@ Public Class AX_Odmeny
             ' The upper bound uses DateSerial with Mesic_ + 1, which rolls over: Mesic_ = 12 gives
             ' January of Rok_ + 1.
             sSQL = "SELECT * from (" & sSQL & ") DTBLX WHERE " &
-           "     DatumZavedeni>='" & Format(DateSerial(Rok_, Mesic_, 1), "dd.MM.yyyy") & " 00:00:01' AND " &
-           "           DatumZavedeni<='" & Format(DateSerial(Rok_, Mesic_ + 1, 1), "dd.MM.yyyy") & " 00:00:01' "
+           "     DatumZavedeni>='" & Format(DateSerial(Rok_, Mesic_, 1), "dd.MM.yyyy") & " 00:00:00' AND " &
+           "           DatumZavedeni<'" & Format(DateSerial(Rok_, Mesic_ + 1, 1), "dd.MM.yyyy") & " 00:00:00' "
         Else
             sSQL = "SELECT * from (" & sSQL & ") DTBLX WHERE " &
            "     Vyplata_Mesic=" & Mesic_ & " AND " &
@@ -448,7 +448,7 @@ Public Class AX_Odmeny
         End If
         Try
             If Me.Grd.Selected.Rows.Count = 1 Then fncEdit()
-        Catch : End Try
+        Catch : MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "") : End Try
     End Sub
 
     Public Sub fncAdd()
@@ -466,7 +466,7 @@ Public Class AX_Odmeny
                     If Grd.Rows(i).Cells("ID").Text = iNewID Then
                         Grd.Rows(i).Activated = True
                         Grd.Rows(i).Selected = True
-                        Exit Sub
+                        Exit For
                     End If
                 Next i
             Else
@@ -497,7 +497,7 @@ Public Class AX_Odmeny
                     If Grd.Rows(i).Cells("ID").Text = iID Then
                         Grd.Rows(i).Activated = True
                         Grd.Rows(i).Selected = True
-                        Exit Sub
+                        Exit For
                     End If
                 Next i
             End If
