@@ -366,7 +366,7 @@ Public Class AX_Priplatky
                     If Grd.Rows(x).Cells("ID").Text = DCPID Then
                         Grd.Rows(x).Activated = True
                         Grd.Rows(x).Selected = True
-                        Exit Sub
+                        Exit For
                     End If
                 Next
 
@@ -408,7 +408,7 @@ Public Class AX_Priplatky
                     If Grd.Rows(x).Cells("ID").Text = DcpID Then
                         Grd.Rows(x).Activated = True
                         Grd.Rows(x).Selected = True
-                        Exit Sub
+                        Exit For
                     End If
                 Next
             End If
