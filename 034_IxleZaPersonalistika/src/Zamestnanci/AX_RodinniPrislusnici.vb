@@ -135,6 +135,7 @@ Public Class AX_RodinniPrislusnici
                 fncEdit()
             End If
         Catch
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
 
@@ -153,7 +154,7 @@ Public Class AX_RodinniPrislusnici
                 If Grd.Rows(ID).Cells("ID").Text = IDNEW Then
                     Me.Grd.Rows(ID).Activated = True
                     Me.Grd.Rows(ID).Selected = True
-                    Exit Sub
+                    Exit For
                 End If
             Next
         Else
@@ -179,7 +180,7 @@ Public Class AX_RodinniPrislusnici
                     If Grd.Rows(i).Cells("ID").Text = ID Then
                         Me.Grd.Rows(i).Activated = True
                         Me.Grd.Rows(i).Selected = True
-                        Exit Sub
+                        Exit For
                     End If
                 Next
             End If
