@@ -219,13 +219,12 @@ Public Class AX_Srazky
             Dim F As New frm_Srazky_Edit(enumFormCreateStyle.NewRecord, _ID, ID, _IDPP, _IsAdmin)
             If F.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Nacist()
-                ' Reselects the saved record after reload. The loop exits on the first match,
-                ' which also skips disposing the form.
+                ' Reselects the saved record after reload. The loop exits on the first match.
                 For j As Long = 0 To Grd.Rows.Count - 1
                     If Grd.Rows(j).Cells("ID").Text = ID Then
                         Grd.Rows(j).Activated = True
                         Grd.Rows(j).Selected = True
-                        Exit Sub
+                        Exit For
                     End If
                 Next
             Else
@@ -259,7 +258,7 @@ Public Class AX_Srazky
                     If Grd.Rows(j).Cells("ID").Text = ID Then
                         Grd.Rows(j).Activated = True
                         Grd.Rows(j).Selected = True
-                        Exit Sub
+                        Exit For
                     End If
                 Next
             End If
