@@ -127,7 +127,7 @@ Public Class AX_Vzdelani
                 If Grd.Rows(i).Cells("ID").Text = NewID Then
                     Grd.Rows(i).Activated = True
                     Grd.Rows(i).Selected = True
-                    Exit Sub
+                    Exit For
                 End If
             Next
         Else
@@ -155,7 +155,7 @@ Public Class AX_Vzdelani
                 If Grd.Rows(i).Cells("ID").Text = ID Then
                     Grd.Rows(i).Activated = True
                     Grd.Rows(i).Selected = True
-                    Exit Sub
+                    Exit For
                 End If
 
             Next
