@@ -78,6 +78,11 @@ Public Class AX_ZamestnaniPredchozi
                 UltraToolbarsManager1.Tools.Item("fncEdit").SharedProps.Enabled = False
                 UltraToolbarsManager1.Tools.Item("fncDelete").SharedProps.Enabled = True
         End Select
+        If _rdonly Then
+            UltraToolbarsManager1.Tools.Item("fncAdd").SharedProps.Enabled = False
+            UltraToolbarsManager1.Tools.Item("fncEdit").SharedProps.Enabled = False
+            UltraToolbarsManager1.Tools.Item("fncDelete").SharedProps.Enabled = False
+        End If
     End Sub
     Private Sub Grd_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles Grd.DoubleClick
         Try
@@ -86,10 +91,11 @@ Public Class AX_ZamestnaniPredchozi
                 fncEdit()
             End If
         Catch
-
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
     Public Sub fncAdd()
+        If _rdonly Then Exit Sub
         ' The ID is taken before the dialog opens so the dialog works on a known ID and the new
         ' row can be found and selected after the reload.
         Dim IDNew As Integer = Core.NETCore.Database.NewID("UZIVATELE_Seznamy")
@@ -103,7 +109,7 @@ Public Class AX_ZamestnaniPredchozi
                 If CDbl(Grd.Rows(CInt(i)).Cells("ID").Text) = IDNew Then
                     Grd.Rows(CInt(i)).Activated = True
                     Grd.Rows(CInt(i)).Selected = True
-                    Exit Sub
+                    Exit For
                 End If
             Next
 
@@ -119,6 +125,7 @@ Public Class AX_ZamestnaniPredchozi
         frmF2 = Nothing
     End Sub
     Public Sub fncEdit()
+        If _rdonly Then Exit Sub
         If Grd.Selected.Rows.Count = 1 Then
             Dim ID As Long = CLng(Grd.Selected.Rows(0).Cells("ID").Text)
             Dim frmF2 As New frm_ZamestnaniPredchozi_Edit(1, _ID, ID)
@@ -131,7 +138,7 @@ Public Class AX_ZamestnaniPredchozi
                     If CDbl(Grd.Rows(CInt(i)).Cells("ID").Text) = ID Then
                         Grd.Rows(CInt(i)).Activated = True
                         Grd.Rows(CInt(i)).Selected = True
-                        Exit Sub
+                        Exit For
                     End If
                 Next
             End If
@@ -140,6 +147,7 @@ Public Class AX_ZamestnaniPredchozi
         End If
     End Sub
     Public Sub fncDelete()
+        If _rdonly Then Exit Sub
         If Grd.Selected.Rows.Count > 0 Then
             ' All selected rows are deleted before the reload, because the reload rebinds the grid
             ' and would empty this selection.
