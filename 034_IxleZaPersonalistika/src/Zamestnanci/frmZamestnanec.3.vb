@@ -106,13 +106,13 @@ Partial Public Class frmZamestnanec
                                                 & "ZP_Nazev = " & iZPNazev & ", " _
                                                 & "ZP_Ucet = @ZP_Ucet, " _
                                                 & "Duchod_Ano = " & IIf(Me.chckPobiranyDuchod.Checked = True, 1, 0) & ", " _
-                                                & "Duchod_Datum = " & IIf(Me.chckPobiranyDuchod.Checked = True, "@Duchod_Datum", "NULL") & ", " _
+                                                & "Duchod_Datum = " & IIf(Me.chckPobiranyDuchod.Checked = True AndAlso IsDate(Me.cboDuchodDatumVymeru.Text), "@Duchod_Datum", "NULL") & ", " _
                                                 & "Duchod_Druh = @Duchod_Druh, " _
                                                 & "Duchod_Vyse = @Duchod_Vyse, " _
                                                 & "Duchod_VyseSpec = @Duchod_VyseSpec, " _
                                                 & "Invalid_Ano = " & IIf(Me.chckZPC.Checked = True, 1, 0) & ", " _
-                                                & "Invalid_Od = " & IIf(Me.chckZPC.Checked = True, "@Invalid_Od", "NULL") & ", " _
-                                                & "Invalid_Datum = " & IIf(Me.chckZPC.Checked = True, "@Invalid_Datum", "NULL") & ", " _
+                                                & "Invalid_Od = " & IIf(Me.chckZPC.Checked = True AndAlso IsDate(Me.cboInvalidOd.Text), "@Invalid_Od", "NULL") & ", " _
+                                                & "Invalid_Datum = " & IIf(Me.chckZPC.Checked = True AndAlso IsDate(Me.cboInvalidDatumVymeru.Text), "@Invalid_Datum", "NULL") & ", " _
                                                 & "Zdrav_Popis = @Zdrav_Popis, " _
                                                 & "Urad_Prac = @Urad_Prac, " _
                                                 & "Rizeni_Soudni = @Rizeni_Soudni, " _
@@ -147,7 +147,7 @@ Partial Public Class frmZamestnanec
                 .AddWithValue("@Duchod_Datum", Me.cboDuchodDatumVymeru.Text)
                 .AddWithValue("@Duchod_Druh", Me.tDuchodDruh.Text)
                 .AddWithValue("@Duchod_Vyse", Me.tDuchodVyse.Text)
-                .AddWithValue("@Duchod_VyseSpec", Me.cboDuchodMena.SelectedItem.DataValue)
+                .AddWithValue("@Duchod_VyseSpec", If(Me.cboDuchodMena.SelectedItem Is Nothing, -1, Me.cboDuchodMena.SelectedItem.DataValue))
                 .AddWithValue("@Invalid_Od", Me.cboInvalidOd.Text)
                 .AddWithValue("@Invalid_Datum", Me.cboInvalidDatumVymeru.Text)
                 .AddWithValue("@Zdrav_Popis", Me.tZdravStavPopis.Text)
@@ -220,7 +220,7 @@ Partial Public Class frmZamestnanec
 
         Dim VysledekCiselnik As structure_CntrResponse
         ' The currently selected insurer is passed in so the lookup can start on it.
-        VysledekCiselnik = Ciselnik.GetCiselnik(36, Me.cboZPNazev.SelectedItem.DataValue, Me, "")
+        VysledekCiselnik = Ciselnik.GetCiselnik(36, If(Me.cboZPNazev.SelectedItem Is Nothing, -1, Me.cboZPNazev.SelectedItem.DataValue), Me, "")
 
         If VysledekCiselnik.cn_ID <> -1 Then
             ' After a pick, the combo box is refilled and given the picked ID. An entry added
@@ -233,7 +233,7 @@ Partial Public Class frmZamestnanec
         Dim VysledekCiselnik As structure_CntrResponse
 
         ' Same pattern as the insurer lookup, for the pension currency list.
-        VysledekCiselnik = Ciselnik.GetCiselnik(19, Me.cboDuchodMena.SelectedItem.DataValue, Me, "")
+        VysledekCiselnik = Ciselnik.GetCiselnik(19, If(Me.cboDuchodMena.SelectedItem Is Nothing, -1, Me.cboDuchodMena.SelectedItem.DataValue), Me, "")
 
         If VysledekCiselnik.cn_ID <> -1 Then
             Core.NETCore.Ciselniky.Ciselnik.FillList(19, Me.cboDuchodMena, 2, VysledekCiselnik.cn_ID, True, " ", enums_CntrSortType.Default, enums_CntrSortOrder.Ascending)
@@ -277,7 +277,7 @@ Partial Public Class frmZamestnanec
     Private Sub btnCis_DopravaDoZamestnani_Click(sender As Object, e As EventArgs) Handles btnCis_DopravaDoZamestnani.Click
         Dim VysledekCiselnik As structure_CntrResponse
         ' Same pattern as the insurer lookup, for the transport-to-work list.
-        VysledekCiselnik = Ciselnik.GetCiselnik(11009, Me.cboDopravaDoZamestnani.SelectedItem.DataValue, Me, "")
+        VysledekCiselnik = Ciselnik.GetCiselnik(11009, If(Me.cboDopravaDoZamestnani.SelectedItem Is Nothing, -1, Me.cboDopravaDoZamestnani.SelectedItem.DataValue), Me, "")
         If VysledekCiselnik.cn_ID <> -1 Then
             Core.NETCore.Ciselniky.Ciselnik.FillList(11009, Me.cboDopravaDoZamestnani, 1, VysledekCiselnik.cn_ID, True, " ", enums_CntrSortType.Default, enums_CntrSortOrder.Ascending)
         End If
@@ -420,8 +420,9 @@ Partial Public Class frmZamestnanec
 
     Private Sub btnRodneCislo_Click(sender As Object, e As EventArgs) Handles btnRodneCislo.Click
         ' The birth number dialog gets this employee's ID and opens modally over the card.
-        Dim frm As New frmRodneCislo(iID)
-        frm.ShowDialog()
+        Using frm As New frmRodneCislo(iID)
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub BtnArchivace_Click(sender As Object, e As EventArgs)
