@@ -92,8 +92,12 @@ Public Class frm_Jazyky_Edit
         Dim da As SqlDataAdapter
         Dim str As String
 
-        ' Only the exam text goes in as a parameter. Both combos must have a selected item,
-        ' because a Nothing SelectedItem throws before the SQL is built.
+        ' Only the exam text goes in as a parameter. Both combos must have a selected item;
+        ' otherwise nothing is saved and the dialog stays open.
+        If cboLang.SelectedItem Is Nothing OrElse cboExp.SelectedItem Is Nothing Then
+            UI.MsgboxTranslated("Nebyl vybrán jazyk nebo úroveň znalosti. ", MsgBoxStyle.Exclamation, Nothing, "")
+            Exit Sub
+        End If
         str = "UPDATE UZIVATELE_Seznamy SET " & _
                     "ID_Uzivatel = " & _IDUser & ", " & _
                     "ID_Seznam = 13, " & _
