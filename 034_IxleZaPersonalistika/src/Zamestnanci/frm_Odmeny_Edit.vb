@@ -94,6 +94,8 @@ Public Class frm_Odmeny_Edit
                 rbOdmena.Checked = True
             Else
                 rbPokuta.Checked = True
+                Label44.Text = "Druh pokuty :"
+                Label51.Text = "Výše pokuty :"
             End If
 
             ' The kind list is 11100 when rbOdmena is checked and 11101 otherwise, so the radio
