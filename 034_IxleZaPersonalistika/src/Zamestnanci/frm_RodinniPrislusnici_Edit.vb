@@ -67,6 +67,12 @@ Public Class frm_RodinniPrislusnici_Edit
             Exit Sub
         End If
 
+        If cboPerson.SelectedItem Is Nothing Then
+            UI.MsgboxTranslated(("Nebyl vybrán vztah osoby. "), MsgBoxStyle.Information, ("Rodinní příslušníci"), "")
+            cboPerson.Select()
+            Exit Sub
+        End If
+
         ' The adapter only carries the command; it is run directly with ExecuteNonQuery below.
         Dim sda As New System.Data.SqlClient.SqlDataAdapter("UPDATE UZIVATELE_Seznamy SET ID_Uzivatel = " & _IDUser & ", " &
                                                             "ID_Seznam = 11, " &
@@ -95,7 +101,7 @@ Public Class frm_RodinniPrislusnici_Edit
 
     Private Sub btnCisPersons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCisPersons.Click
         Dim response As structure_CntrResponse
-        response = Core.Ciselniky.Ciselnik.GetCiselnik(61, CInt(cboPerson.SelectedItem.DataValue), Me, "")
+        response = Core.Ciselniky.Ciselnik.GetCiselnik(61, If(cboPerson.SelectedItem Is Nothing, 0, CInt(cboPerson.SelectedItem.DataValue)), Me, "")
         ' -1 means nothing was chosen, so the list is left as it was; otherwise it is reloaded so
         ' new entries appear.
         If response.cn_ID <> -1 Then
