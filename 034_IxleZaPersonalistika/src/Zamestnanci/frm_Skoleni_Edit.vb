@@ -74,6 +74,12 @@ Public Class frm_Skoleni_Edit
             Exit Sub
         End If
 
+        If Me.cboTyp.SelectedItem Is Nothing Then
+            UI.MsgboxTranslated("Nebyl vybrán druh. ", MsgBoxStyle.Exclamation, Nothing, "")
+            Me.cboTyp.Select()
+            Exit Sub
+        End If
+
         Dim Sqlcomm As New SqlClient.SqlDataAdapter("UPDATE UZIVATELE_Skoleni SET " & _
                                        "ID_Uzivatel = " & _IDUser & ", " & _
                                        "Typ = " & IIf(Me.rbZkouska.Checked, 0, 1) & ", " & _
