@@ -133,7 +133,8 @@ Public Class frm_Srazky_Edit
             End If
 
             Return True
-        Catch
+        Catch ex As Exception
+            UI.MsgboxTranslated("Záznam ID = " & _ID & " se nepodařilo načíst. " & ex.Message, MsgBoxStyle.Critical, "Kritická chyba", "")
             Return False
         End Try
     End Function
@@ -188,8 +189,14 @@ Public Class frm_Srazky_Edit
         da.SelectCommand.Parameters.AddWithValue("@SrazkaKym", tSrazkyKym.Text)
         da.SelectCommand.Parameters.AddWithValue("@CisloUctu", tSrazkyCU.Text)
 
-        da.SelectCommand.ExecuteNonQuery()
-        Database.Close(da)
+        Try
+            da.SelectCommand.ExecuteNonQuery()
+        Catch ex As Exception
+            UI.MsgboxTranslated("Záznam ID = " & _ID & " se nepodařilo uložit. " & ex.Message, MsgBoxStyle.Critical, "Kritická chyba", "")
+            Exit Sub
+        Finally
+            Database.Close(da)
+        End Try
 
         c = Nothing
 
