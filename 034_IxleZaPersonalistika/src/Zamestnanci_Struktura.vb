@@ -67,9 +67,9 @@ Public Class Zamestnanci_Struktura
                             SQLCommand = SQLCommand
                         Else
                             ' Without archived items, only employees with an active employment row
-                            ' are kept. The inner join repeats an employee once for each active
-                            ' employment row they have.
-                            SQLCommand = "SELECT Uzivatele.ID_Stredisko" & "," & "Uzivatele.ID_Parent" & "," & "Uzivatele.Expanded" & ", " & "Uzivatele.ID" & ", Uzivatele.ID_Level " & "," & "LTRIM(ISNULL(dbo.UZIVATELE.Titul_Pred, '') + N' ' + ISNULL(dbo.UZIVATELE.Jmeno, '') + N' ' + ISNULL(dbo.UZIVATELE.Prijmeni, '') + N' ' + ISNULL(dbo.UZIVATELE.Titul_Za, '')) as Jmeno" & " " &
+                            ' are kept. DISTINCT keeps one row per employee even when they have
+                            ' several active employment rows.
+                            SQLCommand = "SELECT DISTINCT Uzivatele.ID_Stredisko" & "," & "Uzivatele.ID_Parent" & "," & "Uzivatele.Expanded" & ", " & "Uzivatele.ID" & ", Uzivatele.ID_Level " & "," & "LTRIM(ISNULL(dbo.UZIVATELE.Titul_Pred, '') + N' ' + ISNULL(dbo.UZIVATELE.Jmeno, '') + N' ' + ISNULL(dbo.UZIVATELE.Prijmeni, '') + N' ' + ISNULL(dbo.UZIVATELE.Titul_Za, '')) as Jmeno" & " " &
                         "from " & "UZIVATELE" & " " &
                         "INNER JOIN PERSONALISTIKA_PracovniPomer ON UZIVATELE.ID = PERSONALISTIKA_PracovniPomer.ID_Zamestnanec" & " " &
                         "WHERE   UZIVATELE.ID_Level =" & i & " " &
@@ -81,7 +81,7 @@ Public Class Zamestnanci_Struktura
                         Database.Close(Adp_Uziv)
                         ' Level 1 employees hang under their cost centre through ID_Stredisko.
                         ' Deeper levels link to the previous level through ID_Parent instead.
-                        Ds.Relations.Add("Relace" & i, Ds.Tables("tb_Stredisko").Columns("ID"), Ds.Tables("Tbl" & i).Columns("ID_Stredisko"))
+                        Ds.Relations.Add("Relace" & i, Ds.Tables("tb_Stredisko").Columns("ID"), Ds.Tables("Tbl" & i).Columns("ID_Stredisko"), False)
                     Catch
                     End Try
                 Else
@@ -93,7 +93,7 @@ Public Class Zamestnanci_Struktura
                         If chk_ShowArchiveItem.Checked = True Then
                             SQLCommand = SQLCommand
                         Else
-                            SQLCommand = "SELECT Uzivatele.ID_Stredisko" & "," & "Uzivatele.ID_Parent" & "," & "Uzivatele.Expanded" & ", " & "Uzivatele.ID" & ", Uzivatele.ID_Level " & "," & "LTRIM(ISNULL(dbo.UZIVATELE.Titul_Pred, '') + N' ' + ISNULL(dbo.UZIVATELE.Jmeno, '') + N' ' + ISNULL(dbo.UZIVATELE.Prijmeni, '') + N' ' + ISNULL(dbo.UZIVATELE.Titul_Za, '')) as Jmeno" & " " &
+                            SQLCommand = "SELECT DISTINCT Uzivatele.ID_Stredisko" & "," & "Uzivatele.ID_Parent" & "," & "Uzivatele.Expanded" & ", " & "Uzivatele.ID" & ", Uzivatele.ID_Level " & "," & "LTRIM(ISNULL(dbo.UZIVATELE.Titul_Pred, '') + N' ' + ISNULL(dbo.UZIVATELE.Jmeno, '') + N' ' + ISNULL(dbo.UZIVATELE.Prijmeni, '') + N' ' + ISNULL(dbo.UZIVATELE.Titul_Za, '')) as Jmeno" & " " &
                         "from " & "UZIVATELE" & " " &
                         "INNER JOIN PERSONALISTIKA_PracovniPomer ON UZIVATELE.ID = PERSONALISTIKA_PracovniPomer.ID_Zamestnanec" & " " &
                         "WHERE   UZIVATELE.ID_Level =" & i & " " &
@@ -106,7 +106,7 @@ Public Class Zamestnanci_Struktura
                         ' This needs Tbl(i-1) to exist. Any error at a level is swallowed by the
                         ' empty Catch, so that level and every level below it get no relation and
                         ' show no band.
-                        Ds.Relations.Add("Relace" & i, Ds.Tables("Tbl" & i - 1).Columns("ID"), Ds.Tables("Tbl" & i).Columns("ID_Parent"))
+                        Ds.Relations.Add("Relace" & i, Ds.Tables("Tbl" & i - 1).Columns("ID"), Ds.Tables("Tbl" & i).Columns("ID_Parent"), False)
                     Catch
                     End Try
 
