@@ -37,7 +37,7 @@ Public Class addZamestnanec_Wizard
 
     Private Sub AddUzivatel_Wizard_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Select Case Me.DialogResult
-            Case Windows.Forms.DialogResult.Cancel
+            Case Windows.Forms.DialogResult.Cancel, Windows.Forms.DialogResult.None
                 'Pokud je zavírání přes zavírací křížek, ale přidávaný uživatel ještě nebyl uložen, bude smazána jeho defaultní dočasná karta
                 DeleteOnCancelNew()
             Case Windows.Forms.DialogResult.OK
@@ -49,7 +49,7 @@ Public Class addZamestnanec_Wizard
 
 
     Private Function ValidateForm() As Boolean
-        If Len(Me.TxtRodneCislo.Text) < 2 Then
+        If Len(Me.TxtRodneCislo.Text) < 6 Then
             UI.MsgboxTranslated("Rodné číslo nebo jiné identifikační číslo musí mít nejméně 6 a nejvíce 16 znaků.", MsgBoxStyle.Information, Nothing, "")
             Me.TxtRodneCislo.Focus()
             Return False
@@ -60,15 +60,14 @@ Public Class addZamestnanec_Wizard
 
                 'Následuje kontrola, zda nemáme na vstupu existující kartu zaměstnance !!!
                 If NETCore.Employees.Employee.JeZamestnanec(RcExist) = True Then
-                    ' An active employee card blocks the add. The temporary row is dropped and the
+                    ' An active employee card blocks the add. The temporary row is kept and the
                     ' dialog stays open.
                     If NETCore.Employees.Employee.StavKarty(RcExist).Stav = NETCore.Employees.Employee.StavyKartyUzivatele.Aktivni Then
-                        DeleteOnCancelNew()
                         UI.MsgboxTranslated("Karta zaměstnance s tímto rodným číslem již existuje.", MsgBoxStyle.Information, Nothing, "")
                         Return False
                     Else
-                        ' Answering No falls through to the final Return True, so the dialog
-                        ' closes as OK.
+                        ' Answering No keeps the dialog open, so the user can correct the number
+                        ' or cancel.
                         If UI.MsgboxTranslated("Karta zaměstnance s tímto rodným číslem již existuje ale je archivována. " & _
                         "Přejete si kartu altivovat?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
 
@@ -88,6 +87,8 @@ Public Class addZamestnanec_Wizard
                             karta_zamestnance.ShowDialog()
 
                             Return True
+                        Else
+                            Return False
                         End If
                     End If
                 'Následuje kontrola, zda nemáme na vstupu existující kartu uživatele !!!
