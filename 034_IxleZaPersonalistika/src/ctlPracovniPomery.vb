@@ -12,6 +12,7 @@ Public Class ctlPracovniPomery
     ''' This stays -1 until the public Nacist sets the employee.
     ''' </summary>
     Private iIDZamestnanec As Integer = -1
+    Private bReadOnly As Boolean = False
 
     ''' <summary>
     ''' Stores the employee ID so that refresh and each add, edit or delete reload the same
@@ -19,6 +20,7 @@ Public Class ctlPracovniPomery
     ''' </summary>
     Public Sub Nacist(ByVal IDZamestnanec As Integer, ByVal isReadOnly As Boolean)
         iIDZamestnanec = IDZamestnanec
+        bReadOnly = isReadOnly
         Nacist()
     End Sub
 
@@ -123,7 +125,7 @@ Public Class ctlPracovniPomery
     End Sub
 
     Private Sub Grd_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grd.DoubleClick
-        If Grd.Selected.Rows.Count = 0 Then Exit Sub
+        If Grd.Selected.Rows.Count = 0 Or bReadOnly Then Exit Sub
         Edit()
     End Sub
 
@@ -179,8 +181,13 @@ Public Class ctlPracovniPomery
         If Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit vybraný pracovní poměr?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
         cmd = New SqlClient.SqlCommand("DELETE PERSONALISTIKA_PracovniPomer WHERE ID=@ID", Database.Connection)
         cmd.Parameters.AddWithValue("@ID", Grd.Selected.Rows(0).Cells("ID").Value)
-        cmd.ExecuteNonQuery()
-        Database.Close(cmd)
+        Try
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+        Finally
+            Database.Close(cmd)
+        End Try
         Nacist()
     End Sub
 
@@ -191,7 +198,8 @@ Public Class ctlPracovniPomery
     Private Sub SetTlacitka()
 
 
-        If Grd.Selected.Rows.Count = 0 Then
+        UltraToolbarsManager1.Tools("Add").SharedProps.Enabled = Not bReadOnly
+        If Grd.Selected.Rows.Count = 0 Or bReadOnly Then
             UltraToolbarsManager1.Tools("Edit").SharedProps.Enabled = False
             UltraToolbarsManager1.Tools("Delete").SharedProps.Enabled = False
         Else
