@@ -455,9 +455,9 @@ ErrHandl:
 
                 xp = xp & xx(xi).DatumOd.ToShortDateString
                 If xx(xi).JeDatumDo Then xp = xp & " - " & xx(xi).DatumDo.ToShortDateString
-            End If
 
-            CboObject.Items.Add(xx(xi).ID_PracovniPomer, xp)
+                CboObject.Items.Add(xx(xi).ID_PracovniPomer, xp)
+            End If
         Next xi
         xx = Nothing
 
@@ -488,11 +488,11 @@ ErrHandl:
         If ds.Tables(0).Rows.Count = 1 Then
             adaptUPD = New SqlDataAdapter("UPDATE UZIVATELE SET PracovniPomer_Aktivni = 1, PracovniPomer_ID = " & ds.Tables(0).Rows(0).Item("ID") & " " & "WHERE ID = " & ID_Zamestnanec, Database.Connection)
             adaptUPD.SelectCommand.ExecuteNonQuery()
-            Database.Close(adapt)
+            Database.Close(adaptUPD)
         ElseIf ds.Tables(0).Rows.Count > 1 Then
             adaptUPD = New SqlDataAdapter("UPDATE UZIVATELE SET PracovniPomer_Aktivni = 0, PracovniPomer_ID = -1 WHERE ID = " & ID_Zamestnanec, Database.Connection)
             adaptUPD.SelectCommand.ExecuteNonQuery()
-            Database.Close(adapt)
+            Database.Close(adaptUPD)
         Else
             ' With no active contract, a single future contract that is not terminated gives flag
             ' 2, and none or several give 0. These flag values match Aktivni and BudeNastoupen in
