@@ -78,6 +78,7 @@ Public Class frmPracovniPomer
                 Me.tDPU.Value = cSysnum(DR("DelkaUvazku") & "")
                 Call Core.NETCore.Ciselniky.Ciselnik.FillList(enums_Ciselnik_Druh.Jednotky_Casu_Ukoly, Me.cboPracDelka, 1, CInt(Val(DR("DelkaUvazkuMJ") & "")), True, " ", enums_CntrSortType.None, enums_CntrSortOrder.Ascending)
                 Me.cboPPDo.Value = DR("DobaDo")
+                Me.tPracNapln.Text = DR("Napln") & ""
                 If Val(DR("SlevaDane") & "") = 1 Then
                     Me.chckSlevaDane.Checked = True
                 Else
@@ -242,7 +243,7 @@ Public Class frmPracovniPomer
                               "Vznik=" & cSQLDat(Me.cboPracVznik.Value) & ", " &
                               "Vznik_Value=" & Val(Format(Me.cboPracVznik.Value, "yyddMM")) & ", " &
                               "Funkce=" & cboPracFce.SelectedItem.DataValue & ", " &
-                              "ZkusebniDoba=" & cSQLDat(Me.tZkDoba.Value) & ", " &
+                              "ZkusebniDoba=" & cSQLnum(Me.tZkDoba.Value) & ", " &
                               "ZkusebniDobaMJ=" & cboZkDobaDate.SelectedItem.DataValue & ", " &
                               "ZakladniPlat=" & cSQLnum(Me.tZaklPlat.Value) & ", " &
                               "PlatovaTrida=" & cboPlatovaTrida.SelectedItem.DataValue & ", " &
