@@ -206,9 +206,8 @@ Public Class Translator
                 If TypeOf k Is Ixleza.Controls.IStandardButton Then
                     CType(k, Ixleza.Controls.IStandardButton).Appearance.TextTrimming = Infragistics.Win.TextTrimming.EllipsisWord
                 End If
-                If k.Tag IsNot Nothing Then
-                    ' Tag is read late bound as a string. A Tag of another type can throw, and the
-                    ' Catch below stops the loop when it does.
+                If TypeOf k.Tag Is String Then
+                    ' Tag is read late bound as a string. A Tag of another type is skipped.
                     If k.Tag.Contains("<LS:") Then
                         k.Text = LocalizedStringByKey(k.Tag)
 
