@@ -11,6 +11,7 @@ Public Class addUmisteni
     Private iID As Integer = -1
     Private AddNewMode As Boolean = False
     Private CanEdit As Boolean = True
+    Private SaveFailed As Boolean = False
 
     Public Sub New(ID As Integer, AddNewMode As Boolean)
 
@@ -184,6 +185,7 @@ Public Class addUmisteni
     ''' the same limit as txtSektor's MaxLength.
     ''' </summary>
     Private Sub Ulozit()
+        Me.SaveFailed = False
         Try
             Dim StrSQL As String = "UPDATE         SKLAD_CIS_Pozice SET                           ID_Sklad=@ID_Sklad, " & _
                                    "               ID_Velikost=@ID_Velikost, " & _
@@ -218,6 +220,7 @@ Public Class addUmisteni
             Core.NETCore.Database.Close(Prikaz)
 
         Catch ex As Exception
+            Me.SaveFailed = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
@@ -237,6 +240,10 @@ Public Class addUmisteni
                     ' A locked position closes with OK without writing anything.
                     If Me.CanEdit Then
                         Ulozit()
+                        If Me.SaveFailed Then
+                            Me.DialogResult = DialogResult.None
+                            e.Cancel = True
+                        End If
                     End If
 
                 Else
@@ -247,10 +254,15 @@ Public Class addUmisteni
             ' writes the same location into the new row.
             Case DialogResult.Yes
                 If Me.ValidateForm = True Then
-                    Ulozit()
-                    Me.iID = Core.NETCore.Database.NewID("SKLAD_CIS_Pozice")
-                    Me.CanEdit = True
-                    Me.SetTlacitka()
+                    If Me.CanEdit Then
+                        Ulozit()
+                    End If
+                    If Not Me.SaveFailed Then
+                        Me.AddNewMode = True
+                        Me.iID = Core.NETCore.Database.NewID("SKLAD_CIS_Pozice")
+                        Me.CanEdit = True
+                        Me.SetTlacitka()
+                    End If
                 Else
 
                     Me.DialogResult = DialogResult.None
@@ -261,18 +273,22 @@ Public Class addUmisteni
                 e.Cancel = True
             Case DialogResult.Retry
                 If Me.ValidateForm = True Then
-                    Ulozit()
-                    ' AddNewMode must be true before Nacist and before any Cancel, so the new row
-                    ' is loaded as a new one and deleted if abandoned.
-                    Me.AddNewMode = True
-                    Me.iID = Core.NETCore.Database.NewID("SKLAD_CIS_Pozice")
-                    ' Reloading shows the new row's values, so the form starts fresh rather than
-                    ' copying.
-                    Me.Nacist()
-                    ' CanEdit is set after Nacist because Nacist already applied the old value
-                    ' through SetTlacitka.
-                    Me.CanEdit = True
-                    Me.SetTlacitka()
+                    If Me.CanEdit Then
+                        Ulozit()
+                    End If
+                    If Not Me.SaveFailed Then
+                        ' AddNewMode must be true before Nacist and before any Cancel, so the new row
+                        ' is loaded as a new one and deleted if abandoned.
+                        Me.AddNewMode = True
+                        Me.iID = Core.NETCore.Database.NewID("SKLAD_CIS_Pozice")
+                        ' Reloading shows the new row's values, so the form starts fresh rather than
+                        ' copying.
+                        Me.Nacist()
+                        ' CanEdit is set after Nacist because Nacist already applied the old value
+                        ' through SetTlacitka.
+                        Me.CanEdit = True
+                        Me.SetTlacitka()
+                    End If
                 Else
                     Me.DialogResult = DialogResult.None
                 End If
@@ -294,12 +310,12 @@ Public Class addUmisteni
         Core.NETCore.Database.Close(Prikaz)
     End Sub
     ''' <summary>
-    ''' Opens the codebook picker positioned on the current item, or on -1 when the combo is empty.
+    ''' Opens the codebook picker positioned on the current item, or on -1 when no item is selected.
     ''' </summary>
     Private Sub CiselnikInit(ByVal CiselnikID As Integer, cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor)
         Dim Ciselnik As New Core.Ciselniky.Ciselnik
         Dim rv As Core.CoreOld.structure_CntrResponse
-        If Trim(cbo.Text & "") <> "" Then
+        If Trim(cbo.Text & "") <> "" AndAlso cbo.SelectedItem IsNot Nothing Then
             rv = Core.Ciselniky.Ciselnik.GetCiselnik(CiselnikID, Val(cbo.SelectedItem.DataValue), Me, "")
         Else
             rv = Core.Ciselniky.Ciselnik.GetCiselnik(CiselnikID, -1, Me, "")
@@ -344,14 +360,16 @@ Public Class addUmisteni
     Private Sub btnCis_Velikost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCis_Velikost.Click
         Dim Ciselnik As New Core.Ciselniky.Ciselnik
         Dim rv As Core.CoreOld.structure_CntrResponse
-        If Trim(cboVelikost.Text & "") <> "" Then
+        If Trim(cboVelikost.Text & "") <> "" AndAlso cboVelikost.SelectedItem IsNot Nothing Then
             rv = Core.Ciselniky.Ciselnik.GetCiselnik(333020, Val(cboVelikost.SelectedItem.DataValue), Me, "")
         Else
             rv = Core.Ciselniky.Ciselnik.GetCiselnik(333020, -1, Me, "")
         End If
 
-        ' Unlike CiselnikInit, this refills the list even when the picker returns -1.
-        Core.NETCore.Ciselniky.Ciselnik.FillList(333020, Me.cboVelikost, 1, rv.cn_ID, True, " ", Core.CoreOld.enums_CntrSortType.None, Core.CoreOld.enums_CntrSortOrder.Ascending)
+        ' As in CiselnikInit, a result of -1 leaves the list and selection as they were.
+        If rv.cn_ID <> -1 Then
+            Core.NETCore.Ciselniky.Ciselnik.FillList(333020, Me.cboVelikost, 1, rv.cn_ID, True, " ", Core.CoreOld.enums_CntrSortType.None, Core.CoreOld.enums_CntrSortOrder.Ascending)
+        End If
 
     End Sub
 
