@@ -13,7 +13,7 @@ Public Class frmSelectPrinter
 #Region "Nacist"
     Private Sub Nacist()
         Core.Printing.UI.GetList_AvailableDocs(iReportGroup, CboDokument, -1, True, True)
-        If (CboDokument.Items.Count > 0) Then CboDokument.SelectedIndex = 1
+        If (CboDokument.Items.Count > 1) Then CboDokument.SelectedIndex = 1
         ' A DataValue above -1 is a real template whose saved printer presets CboTiskarna;
         ' otherwise -1 is passed and no printer is preset.
         If (CboDokument.SelectedItem.DataValue > -1) Then
