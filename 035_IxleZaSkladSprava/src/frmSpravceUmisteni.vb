@@ -419,8 +419,8 @@ Public Class frmSpravceUmisteni : Inherits Ixleza.Controls.IForm
     End Sub
 
     ''' <summary>
-    ''' Errors that a case does not handle itself end in the empty Catch below, and the user sees no
-    ''' message.
+    ''' Errors that a case does not handle itself end in the Catch below, which reports them to the
+    ''' user.
     ''' </summary>
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
         Try
@@ -496,7 +496,8 @@ Public Class frmSpravceUmisteni : Inherits Ixleza.Controls.IForm
                         NETCore.Database.Close(sqlcmd)
                     End Try
             End Select
-        Catch
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
