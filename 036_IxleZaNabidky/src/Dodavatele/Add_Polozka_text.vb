@@ -86,6 +86,7 @@ Public Class Add_Polozka_text
         Dim IDZbozi As Integer = -1
         Dim rs As New ADODB.Recordset
         rs.Open("SELECT * from NABIDKY_Polozky where ID=" & iID, CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+        Try
 
         If Not rs.EOF Then
             ' Type, product and unit are overwritten on every save; this form edits no product or
@@ -104,8 +105,11 @@ Public Class Add_Polozka_text
 
             rs.Update()
         End If
-        rs.Close()
-        rs = Nothing
+        Finally
+            If Not rs.EOF AndAlso rs.EditMode <> ADODB.EditModeEnum.adEditNone Then rs.CancelUpdate()
+            rs.Close()
+            rs = Nothing
+        End Try
     End Sub
 
 #End Region
@@ -180,7 +184,12 @@ Public Class Add_Polozka_text
                 ' A failed check keeps the dialog open, so nothing is saved or deleted.
                 e.Cancel = True
             Else
-                Ulozit()
+                Try
+                    Ulozit()
+                Catch ex As Exception
+                    MsgboxTranslated(ex.Message, MsgBoxStyle.Critical, Nothing, "")
+                    e.Cancel = True
+                End Try
                 'Provedeme uloženi
             End If
         Else
