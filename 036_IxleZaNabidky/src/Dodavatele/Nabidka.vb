@@ -184,7 +184,7 @@ Public Class Nabidka
                 If ValidateForm() Then
                     Ulozit()
                 Else
-                    e.Cancel = False
+                    e.Cancel = True
                 End If
             ' Every close without OK, including the window's close box, discards the draft of a
             ' new offer.
