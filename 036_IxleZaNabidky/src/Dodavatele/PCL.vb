@@ -22,6 +22,7 @@ Namespace Dodavatele
             Else
                 Add = -1
             End If
+            Fo1.Dispose()
 
         End Function
 
@@ -42,6 +43,7 @@ Namespace Dodavatele
             Else
                 Add = -1
             End If
+            Fo1.Dispose()
         End Function
 
 
@@ -56,11 +58,13 @@ Namespace Dodavatele
 
             ' This method has no Try, so form exceptions reach the caller.
             Fo1 = New Nabidka(ID, False)
-            If Fo1.ShowDialog() = DialogResult.OK Then
-                Return True
-            Else
-                Return False
-            End If
+            Using Fo1
+                If Fo1.ShowDialog() = DialogResult.OK Then
+                    Return True
+                Else
+                    Return False
+                End If
+            End Using
         End Function
 
         Public Overloads Shared Function Delete(ByVal ID As Int32) As Boolean
