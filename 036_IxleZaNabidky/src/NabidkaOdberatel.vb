@@ -131,9 +131,10 @@ Public Class NabidkaOdberatel
             CtlPrijemce1.UlozitPrijemce()
             CtlOdberatel1.UlozitOdberatele()
         Catch ex As Exception
-            ' The error is shown but not rethrown, so the closing handler does not cancel and the
-            ' dialog still closes.
+            ' The error is shown but not rethrown. The dialog result is cleared, so the closing
+            ' handler cancels and the dialog stays open.
             Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Me.DialogResult = Windows.Forms.DialogResult.None
 
         Finally
             Database.Close(Cmd)
@@ -187,6 +188,7 @@ Public Class NabidkaOdberatel
             'Save
             If Me.ValidateForm Then
                 Ulozit()
+                If Me.DialogResult <> Windows.Forms.DialogResult.OK Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -197,7 +199,7 @@ Public Class NabidkaOdberatel
     End Sub
 
     ''' <summary>
-    ''' Unchecking keeps the combo's selection, which Ulozit still writes as ID_Mena_Cizi. A
+    ''' Unchecking selects the main currency in the combo, which Ulozit writes as ID_Mena_Cizi. A
     ''' domestic offer is therefore saved as main currency, rate 1.000000.
     ''' </summary>
     Private Sub Set_Tlacitka()
@@ -206,6 +208,7 @@ Public Class NabidkaOdberatel
             Me.nm_Kurz.Enabled = True
         Else
             Me.Cbo_CiziMena.Enabled = False
+            Core.NETCore.Ciselniky.Ciselnik.FillList(19, Cbo_CiziMena, 2, Setting.SettingForMenaKurz.HlavniObchodniMena, False, " ", enums_CntrSortType.None, enums_CntrSortOrder.Ascending)
             Me.nm_Kurz.Value = 1.0
             Me.nm_Kurz.Enabled = False
         End If
