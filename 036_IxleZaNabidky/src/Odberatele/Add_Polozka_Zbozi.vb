@@ -239,7 +239,7 @@ Partial Public Class Add_Polozka_Zbozi
             CtlCeny1.DiscountPercent = PriceSale.RabatCelkem
             CtlCeny1.nmeMnozstvi.Focus()
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
 
     End Sub
