@@ -48,6 +48,7 @@ Namespace Odberatele
                 End If
             Catch ex As Exception
                 ' Any exception gives -1, so the caller cannot tell a failure from a cancel.
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
                 Return -1
             Finally
                 ' Runs on every return path. The Nothing checks cover an exception thrown before
@@ -77,6 +78,7 @@ Namespace Odberatele
                     Return -1
                 End If
             Catch ex As Exception
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
                 Return -1
             Finally
                 If NabidkaForm IsNot Nothing Then NabidkaForm.Dispose()
