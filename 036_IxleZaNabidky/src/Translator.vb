@@ -255,10 +255,9 @@ Public Class Translator
                 ' instead of mid-word.
                 If TypeOf ctrl Is Ixleza.Controls.ILabel Then DirectCast(ctrl, Ixleza.Controls.ILabel).Appearance.TextTrimming = Infragistics.Win.TextTrimming.Word
                 If TypeOf ctrl Is Ixleza.Controls.IStandardButton Then DirectCast(ctrl, Ixleza.Controls.IStandardButton).Appearance.TextTrimming = Infragistics.Win.TextTrimming.Word
-                ' Tag is an Object and Contains is resolved at run time. A Tag whose type has
-                ' no Contains member throws here, which stops the pass through the catch
-                ' above.
-                If Not ctrl.Tag Is Nothing Then
+                ' Tag is an Object. Only a String Tag is read for the marker; any other Tag
+                ' is skipped.
+                If TypeOf ctrl.Tag Is String Then
                     ' The whole Text is replaced by the looked-up string. Any text the control
                     ' had in the designer is lost, even when the lookup only finds the
                     ' placeholder.
