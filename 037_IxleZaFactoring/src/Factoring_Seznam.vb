@@ -91,7 +91,7 @@ Public Class Factoring_Seznam
                      "      DOKLADY_CIS_Druhy.Nazev + ' : ' AS DruhDokladu_Zkratka," & _
                      "      DOKLADY_CIS_FormyUhrady.FormaUhrady ," & _
                      "      DOKLADY.Poznamka," & _
-                     "      CASE WHEN  abs(isnull(DOKLADY.Castka_Cizi, 0) - ISNULL(std_Uhrady.Castka_Cizi,0)) < 0.009 THEN 'Ano' ELSE 'NE' END as  Uhrazeno," & _
+                     "      CASE WHEN  abs(CASE WHEN isnull(DOKLADY.Castka_Cizi, 0) = 0 THEN isnull(DOKLADY.Castka, 0) - ISNULL(std_Uhrady.Castka,0) ELSE isnull(DOKLADY.Castka_Cizi, 0) - ISNULL(std_Uhrady.Castka_Cizi,0) END) < 0.009 THEN 'Ano' ELSE 'NE' END as  Uhrazeno," & _
                      "      a_Ciselnik_1.Val_1 AS Stat,      " & vbCrLf & _
                      "      a_Ciselnik_CIS_SkupinyStatu.Nazev AS Lokace           " & vbCrLf & _
                      "                  " & vbCrLf & _
@@ -170,7 +170,7 @@ Public Class Factoring_Seznam
             'Doplneni filtru castky
             If AxFindBar1.FilterValue Then
                 Dim Where1 As String
-                Where1 = " WHERE Castka_Fakturovano>=" & AxFindBar1.FilterValueFrom & "  AND Castka_Fakturovano <=" & AxFindBar1.FilterValueTo & " "
+                Where1 = " WHERE Castka>=" & AxFindBar1.FilterValueFrom & "  AND Castka <=" & AxFindBar1.FilterValueTo & " "
                 StrSQL = "SELECT * from (" & StrSQL & ") DTBLCASTKA " & Where1
             End If
 
@@ -514,8 +514,8 @@ Public Class Factoring_Seznam
     End Sub
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
 
-        ' The Catch is empty. With no selected row, Rows(0) throws and the click ends without a
-        ' message.
+        ' The Catch reports the error and ends any progress indicator. With no selected row,
+        ' Rows(0) throws and the error is reported.
         Try
 
             Select Case e.Tool.Key
@@ -566,8 +566,8 @@ Public Class Factoring_Seznam
                         'Pokracovat v predkontaci
                         For I As Integer = 0 To Grd.Selected.Rows.Count - 1
                             ' Each selected row is processed in selection order. An exception on
-                            ' one row ends the loop, so later rows are skipped and the closing
-                            ' RaiseProgress() call is not reached.
+                            ' one row ends the loop, so later rows are skipped and the Catch
+                            ' reports the error and ends the progress indicator.
                             MainForm.GetNew().RaiseProgress(Grd.Selected.Rows.Count, I, "Předkontace factoringů")
                             Accounting.Uctovani.PreuctovatFactoring(Grd.Selected.Rows(I).Cells("ID").Value)
                         Next
@@ -576,7 +576,8 @@ Public Class Factoring_Seznam
             End Select
 
         Catch EX As Exception
-
+            MainForm.GetNew().RaiseProgress()
+            ErrorHandler.HandleErr(EX, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
 
     End Sub
