@@ -241,7 +241,7 @@ Public Class Synaptic_Banka_Factoring
 
             ' Cancelled documents get a suffix on their type abbreviation and are drawn in red.
             If Val(e.Row.Cells("Je_Storno").Value & "") = 1 Then
-                e.Row.Cells("DruhDokladu_Zkratka").Value = e.Row.Cells("DruhDokladu_Zkratka").Value & " - STORNO"
+                If Not (e.Row.Cells("DruhDokladu_Zkratka").Value & "").EndsWith(" - STORNO") Then e.Row.Cells("DruhDokladu_Zkratka").Value = e.Row.Cells("DruhDokladu_Zkratka").Value & " - STORNO"
                 e.Row.Appearance.ForeColor = Color.Red
             End If
 
