@@ -210,7 +210,7 @@ Public Class Synaptic_Factoring_Doklady
         Try
             Edit()
         Catch ex As Exception
-
+            MsgboxTranslated(Err.Description)
         End Try
     End Sub
 
@@ -242,7 +242,7 @@ Public Class Synaptic_Factoring_Doklady
     End Sub
 
     Private Sub Add()
-        ' The read-only flag gates Add and Delete only; Edit is not checked against it.
+        ' The read-only flag gates Add, Edit and Delete.
         If Me.iReadOnly Then
             Call Ixleza.Controls.UI.MsgboxTranslated("Uzamčeno pro editaci.", 64 + 0)
         Else
@@ -264,6 +264,10 @@ Public Class Synaptic_Factoring_Doklady
     End Sub
 
     Private Sub Edit()
+        If Me.iReadOnly Then
+            Call Ixleza.Controls.UI.MsgboxTranslated("Uzamčeno pro editaci.", 64 + 0)
+            Exit Sub
+        End If
         ' Passes the link row's ID (DOKLADY_Factoring.ID), not the invoice ID.
         Dim xAdd As New AddPolozkaFactoring(CInt(Grd.Selected.Rows(0).Cells("ID").Value), i_ID_Factoring, False)
         If xAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
