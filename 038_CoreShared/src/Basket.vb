@@ -191,6 +191,7 @@ Public Class Basket
         Command.Parameters.AddWithValue("@SessionGUID", SessionGUID & "")
 
         DataReader = Command.ExecuteReader
+        Try
 
         Content = New InterfaceDefinition.RALMETECBasket.BasketContent
 
@@ -276,8 +277,10 @@ Public Class Basket
 
         End While
 
-        ' Closes the reader and the command once all rows have been read.
+        Finally
+        ' Closes the reader and the command after reading, also when reading fails.
         Call Close(DataReader, Command)
+        End Try
 
         Return Content
 
