@@ -17,7 +17,7 @@ Public Class Catalog
 
         ' Counts the rows whose ID_Parent is the given group. The result stays -1 when the query
         ' fails.
-        Dim cmSeznam As SqlClient.SqlCommand
+        Dim cmSeznam As SqlClient.SqlCommand = Nothing
         Dim Result As Integer = -1
 
         Try
@@ -29,8 +29,10 @@ Public Class Catalog
 
         Finally
 
-            cmSeznam.Connection.Close()
-            cmSeznam.Connection.Dispose()
+            If cmSeznam IsNot Nothing AndAlso cmSeznam.Connection IsNot Nothing Then
+                cmSeznam.Connection.Close()
+                cmSeznam.Connection.Dispose()
+            End If
 
         End Try
 
@@ -264,8 +266,10 @@ Public Class Catalog
         cmSeznam.Parameters.AddWithValue("@Kod", If(Kod, ""))
         cmSeznam.Parameters.AddWithValue("@KodFindable", If(KodFindable, ""))
         cmSeznam.Parameters.AddWithValue("@FilteredBrand", If(FilteredBrand, ""))
-        Dim dr As SqlClient.SqlDataReader = cmSeznam.ExecuteReader
+        Dim dr As SqlClient.SqlDataReader = Nothing
         Dim vysledek As New InterfaceDefinition.RALMETEC.WebCatalogResult
+        Try
+        dr = cmSeznam.ExecuteReader
         While dr.Read
 
             Dim Itm As InterfaceDefinition.RALMETEC.CatalogItem
@@ -385,7 +389,9 @@ Public Class Catalog
 
 
         End While
-        Close(dr, cmSeznam)
+        Finally
+            Close(dr, cmSeznam)
+        End Try
 
         Return vysledek
 
