@@ -17,6 +17,7 @@ Public Class Country
             Dim DataReader As SqlClient.SqlDataReader
 
             DataReader = Command.ExecuteReader()
+            Try
             If DataReader.Read() Then
                 ReturnValue.IDCountry = CInt(DataReader("ID"))
                 ' Appending "" turns a NULL name into an empty string before trimming.
@@ -27,7 +28,9 @@ Public Class Country
                 ReturnValue.CountryName = ""
             End If
 
-            Database.Close(DataReader, Command)
+            Finally
+                Database.Close(DataReader, Command)
+            End Try
 
             Return ReturnValue
         End Get
