@@ -513,7 +513,7 @@ Public Class DeliveryNotes
                " LEFT JOIN SYSTEM_KONTAKTY ON SYSTEM_KONTAKTY.ID=DOKLADY_Prijemky.ID_Objednatel " &
                " LEFT JOIN DOPRAVA_CIS_SeznamDoprav ON DOPRAVA_CIS_SeznamDoprav.ID = DOKLADY_Prijemky.ID_Doprava" &
                " LEFT JOIN (SELECT TOP 1 * FROM  GLOBAL_SidloFirmy ) SIDLO ON 1=1" &
-               " LEFT JOIN (SELECT count(ID) as Pocet, Sum(Cena_Celkem_PoSleve) as Castka ,Sum(Cena_Celkem_PoSleve) as Castka_Cizi, " &
+               " LEFT JOIN (SELECT count(ID) as Pocet, Sum(Cena_Celkem_PoSleve) as Castka ,Sum(Cena_Celkem_PoSleve_Cizi) as Castka_Cizi, " &
                " Sum(Cena_Celkem_PoSleve) + Sum(Cena_Celkem_DPH) as CastkasDPH, Sum(Cena_Celkem_PoSleve_Cizi) + Sum(Cena_Celkem_DPH_Cizi) as CastkasDPH_Cizi," &
                " ID_Prijemka FROM DOKLADY_Polozky  with (nolock) GROUP BY ID_Prijemka) SOUCET" &
                " ON DOKLADY_Prijemky.ID=SOUCET.ID_Prijemka" &
