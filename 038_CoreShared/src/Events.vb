@@ -26,8 +26,11 @@ Public Class Events
                                           "END    ", Database.Connection)
                 ' Any failure is swallowed, so the caller gets no sign that the event was not
                 ' recorded.
-                cmd.ExecuteNonQuery()
-                Database.Close(cmd)
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    Database.Close(cmd)
+                End Try
             Catch
             End Try
         End Sub
