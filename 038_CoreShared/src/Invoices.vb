@@ -115,7 +115,7 @@ Public Class Invoices
             ' Overdue invoices are selected by due date and amount alone, so DateFrom and
             ' DateTo are ignored here.
             If OverdueOnly Then
-                oQuery = "SELECT * from (" & oQuery & ") DTBLDATUM"
+                oQuery = "SELECT * from (" & oQuery & ") DTBLDATUM WHERE 1=1 "
             Else
                 ' The query is wrapped in a derived table so the WHERE can use the DateCreated
                 ' alias. Both bounds are inclusive.
@@ -366,7 +366,7 @@ Public Class Invoices
                    & ", Mena1.Val_2 as  CurrencyDefault " _
                    & ", Mena2.val_2 as CurrencyOfPayment" _
                    & ", ISNULL(DOKLADY_CIS_Druhy.Nazev,'') as  InvoiceType" _
-                   & ", DOKLADY.ID_FormaUhrady as PaymentTypeID" _
+                   & ", ISNULL(DOKLADY.ID_FormaUhrady, 2) as PaymentTypeID" _
                    & ", ISNULL(DOKLADY_CIS_FormyUhrady.FormaUhrady,'') as PaymentType" _
                    & ", ISNULL(DOPRAVA_CIS_SeznamDoprav.NazevDopravy ,'') as TransportType" _
                    & ", ISNULL(DOKLADY.Castka_Zaklad_Cizi ,0) as Value " _
