@@ -134,6 +134,7 @@ Public NotInheritable Class Logger
     End Sub
 
     Public Sub LogK2(ByVal Text As String)
+        If Not _logK2 Then Return
         Dim sw As StreamWriter = Nothing
 
         Try
@@ -217,7 +218,7 @@ Public NotInheritable Class Logger
                          "StackTrace:" & httpExc.StackTrace.ToString & vbCrLf
                 sw.WriteLine(output)
                 If httpExc.InnerException IsNot Nothing Then
-                    output += "InnerException: " & httpExc.InnerException.Message & vbCrLf &
+                    output = "InnerException: " & httpExc.InnerException.Message & vbCrLf &
                               "Source: " & httpExc.InnerException.Source & vbCrLf &
                               "TargetSite: " & httpExc.InnerException.TargetSite.ToString & vbCrLf &
                               "StackTrace:" & httpExc.InnerException.StackTrace.ToString & vbCrLf
@@ -246,10 +247,10 @@ Public NotInheritable Class Logger
                 End If
                 sw.WriteLine(output)
                 If exc.InnerException IsNot Nothing Then
-                    output += "InnerException: " & exc.InnerException.Message & vbCrLf &
-                              "Source: " & exc.Source & vbCrLf &
-                              "TargetSite: " & exc.TargetSite.ToString & vbCrLf &
-                              "StackTrace:" & exc.InnerException.StackTrace.ToString & vbCrLf
+                    output = "InnerException: " & exc.InnerException.Message & vbCrLf &
+                              "Source: " & exc.InnerException.Source & vbCrLf &
+                              "TargetSite: " & System.Convert.ToString(exc.InnerException.TargetSite) & vbCrLf &
+                              "StackTrace:" & exc.InnerException.StackTrace & vbCrLf
                     sw.WriteLine(output)
                 End If
             End If
