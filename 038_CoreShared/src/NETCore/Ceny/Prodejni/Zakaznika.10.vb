@@ -157,8 +157,8 @@ Partial Public Class Zakaznika
                                                 "FROM       SYSTEM_Kontakty_Indivceny_Ms with (nolock) " & _
                                                 "WHERE      ID_Kontakt=" & IDZakaznik & " " & _
                                                 "AND            ID_Podprodukt = " & IDPodprodukt & " " & _
-                                                "AND            MJ_Od>=" & Mnozstvi & " " & _
-                                                "AND            MJ_Do<=" & Mnozstvi & _
+                                                "AND            MJ_Od<=" & Mnozstvi.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & _
+                                                "AND            MJ_Do>=" & Mnozstvi.ToString(System.Globalization.CultureInfo.InvariantCulture) & _
                                                 "    ", Database.Connection)
             Dim result As Double = Database.cSysnum(com.ExecuteScalar() & "")
             Database.Close(com)
