@@ -134,6 +134,7 @@ Partial Public Class Zakaznika
 
         Dim cmd As SqlCommand = New SqlCommand(sSQL.ToString, Database.Connection)
         Dim drData As SqlDataReader = cmd.ExecuteReader
+        Try
         Do While drData.Read
             ' If a joined subquery has several matching rows, the reader returns several rows for
             ' one product. Each row rewrites the same item, so the last row read wins.
@@ -248,7 +249,9 @@ Partial Public Class Zakaznika
 
         Loop
 
-        Database.Close(drData, cmd)
+        Finally
+            Database.Close(drData, cmd)
+        End Try
     End Sub
 
 
