@@ -127,7 +127,7 @@ Namespace NETCore.Ceny.Prodejni
                                               "                ON Sleva_Skupina_UNI.ID_Skupina=ListOfProducts.IDPSkupina " & _
                                               "                LEFT JOIN " & _
                                               "                (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min,  Rabat_Procenta_Min , ID_Dodavatel, Rabat_Eshop, ID_Skupina FROM SYSTEM_Kontakty_Slevy WHERE ID_Skupina_Typ=" & -1 & " AND ID_Hladina=" & IDHladina & " AND ID_Zakaznik=" & IDZakaznik & " AND ID_Dodavatel=-1 AND (ValidTo>=GetDate() OR ValidTo IS NULL)) Sleva_Top_UNI " & _
-                                              "                ON Sleva_Top_UNI.ID_Skupina=-99 ", Database.Connection)
+                                              "                ON Sleva_Top_UNI.ID_Skupina=-1 ", Database.Connection)
 
             Dim reader As SqlClient.SqlDataReader = sqlCmd.ExecuteReader
 
