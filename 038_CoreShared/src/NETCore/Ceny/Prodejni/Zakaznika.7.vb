@@ -117,7 +117,7 @@ Namespace NETCore.Ceny.Prodejni
 
 
             Catch ex As Exception
-
+                Throw
             End Try
         End Sub
 
@@ -220,6 +220,7 @@ Namespace NETCore.Ceny.Prodejni
 
             SQLCMD = New SqlClient.SqlCommand(SQL, Database.Connection)
             SQLReader = SQLCMD.ExecuteReader
+            Dim Nacenene As New List(Of InterfaceDefinition.RALMETEC.CatalogItemPrice)
             While SQLReader.Read
                 ' Every IDProdukt in the result comes from the list, so the lookup finds a
                 ' product. If several rule rows match one level, the product comes back more than
@@ -233,7 +234,8 @@ Namespace NETCore.Ceny.Prodejni
                     ' to the same value. The pre-charge price is kept in CenaPultovaBezKorekce. A
                     ' second run on the same list would apply the charge again on top of the
                     ' raised price.
-                    If Produkt.CenaPultova > 0 And Produkt.EndPriceCharge <> 0 Then
+                    If Produkt.CenaPultova > 0 And Produkt.EndPriceCharge <> 0 And Not Nacenene.Contains(Produkt) Then
+                        Nacenene.Add(Produkt)
                         Produkt.CenaPultovaBezKorekce = Produkt.CenaPultova
                         Produkt.CenaPultova = Produkt.CenaPultova + ((Produkt.CenaPultova / 100) * Produkt.EndPriceCharge)
                         Produkt.CenaProdejni = Produkt.CenaPultova
