@@ -405,10 +405,10 @@ Namespace NETCore.Ceny.Prodejni
                 '-----------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------
                 If iProduct.CenaIndividualniNastavena Then
                     ' When an action price is also set, the individual price replaces it if it is
-                    ' cheaper or if CenaAkcniVzdyPouzit is set. The action is then marked unset.
+                    ' cheaper and CenaAkcniVzdyPouzit is not set. The action is then marked unset.
                     ' No margin floor is checked on this path.
                     If iProduct.CenaAkcniNastavena Then
-                        If iProduct.CenaAkcni > iProduct.CenaIndividualni Or iProduct.CenaAkcniVzdyPouzit Then
+                        If iProduct.CenaAkcni > iProduct.CenaIndividualni And Not iProduct.CenaAkcniVzdyPouzit Then
                             iProduct.CenaAkcniNastavena = False
                             iProduct.CenaProdejni = iProduct.CenaIndividualni
 
