@@ -3,8 +3,11 @@ Namespace NETCore.Doklady.Vydane
         Public Shared ReadOnly Property IDDoklad(ByVal ID As Integer) As Integer
             Get
                 Dim cmd As New SqlClient.SqlCommand("SELECT ID_Doklad FROM DOKLADY_Polozky WHERE ID = " & ID, Database.Connection)
-                IDDoklad = Val(cmd.ExecuteScalar() & "")
-                Database.Close(cmd)
+                Try
+                    IDDoklad = Val(cmd.ExecuteScalar() & "")
+                Finally
+                    Database.Close(cmd)
+                End Try
                 ' A missing item or a NULL ID_Doklad yields -1, never 0.
                 If IDDoklad = 0 Then IDDoklad = -1
             End Get
