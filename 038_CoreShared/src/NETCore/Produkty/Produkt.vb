@@ -190,13 +190,14 @@ Namespace NETCore.Produkty
       Dim Reader As SqlClient.SqlDataReader = Command.ExecuteReader
       Dim tmpItem As ChainedItem
       While Reader.Read
+        tmpItem = Nothing
         If Val(Reader("ID_Typ") & "") = ChainedItemType.Service Then
           tmpItem = New ChainedItem(Val(Reader("ID_Produkt_Vazany") & ""), Enums.TypKarty.Sluzba)
         ElseIf Val(Reader("ID_Typ") & "") = ChainedItemType.Goods Then
           tmpItem = New ChainedItem(Val(Reader("ID_Produkt_Vazany") & ""), Enums.TypKarty.Produkt)
           tmpItem.Cena = Reader("Cena")
         End If
-        Result.Add(tmpItem)
+        If tmpItem IsNot Nothing Then Result.Add(tmpItem)
       End While
       Database.Close(Reader, Command)
       Return Result
