@@ -126,6 +126,7 @@ Namespace NETCore.Produkty
             Dim ReturnData As SqlClient.SqlDataReader = iobjCommand.ExecuteReader
             Dim Result As New SortedList(Of String, CatalogItemDetail)
 
+            Try
             Do While ReturnData.Read
 
                 Dim result_key As String = ""
@@ -311,7 +312,9 @@ Namespace NETCore.Produkty
                     End If
                 End If
             Loop
-            Database.Close(ReturnData, iobjCommand)
+            Finally
+                Database.Close(ReturnData, iobjCommand)
+            End Try
 
             Dim objResult As New CatalogItemDetailResult_Priorized
             ' Values come out in ascending key order, which is the final catalogue order.
