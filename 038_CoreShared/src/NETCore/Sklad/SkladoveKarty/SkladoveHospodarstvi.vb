@@ -93,8 +93,8 @@ Public Class Skupina
     Public Shared ReadOnly Property MJSkladem(ByVal IDSkupina As Integer, ByVal IDSklad As Integer,
                                               Optional ByVal VsechnySklady As Boolean = False, Optional ByVal JenHlavni As Boolean = False) As Double
         Get
+            Dim CMD As SqlClient.SqlCommand = Nothing
             Try
-                Dim CMD As SqlClient.SqlCommand
                 If VsechnySklady = False Then
                     CMD = New SqlClient.SqlCommand("SELECT     sum(MJ_FIFO) as MJ_FIFO " &
                                                    "FROM       SKLAD_Karty with(nolock) " &
@@ -112,18 +112,20 @@ Public Class Skupina
                                                    "          SKLAD_Produkty with(nolock) " &
                                                    "          ON SKLAD_Karty.ID_Produkt = SKLAD_Produkty.ID " &
                                                    "			LEFT JOIN PROVOZOVNY_CIS_Sklady ON PROVOZOVNY_CIS_Sklady.ID=SKLAD_Karty.ID_Sklad " &
+                                                   "WHERE      PROVOZOVNY_CIS_Sklady.ID_Level=1 " &
                                                    "GROUP BY   SKLAD_Produkty.ID_Parent " &
-                                                   "HAVING      PROVOZOVNY_CIS_Sklady.ID_Level=1  AND " &
+                                                   "HAVING      " &
                                                    "SKLAD_Produkty.ID_Parent=" & IDSkupina.ToString, Database.Connection)
 
                 End If
 
                 MJSkladem = Database.cSysnum(CMD.ExecuteScalar & "")
 
-                Database.Close(CMD)
             Catch ex As Exception
                 ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
                 Return 0
+            Finally
+                If CMD IsNot Nothing Then Database.Close(CMD)
             End Try
         End Get
 
