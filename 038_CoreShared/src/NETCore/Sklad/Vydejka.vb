@@ -414,7 +414,7 @@ Public Class Vydejka
         Catch ex As Exception
             ' A failing rollback is ignored, so the original error is the one handled.
             Try
-                tr.Rollback("Delete")
+                tr.Rollback()
             Catch
             End Try
 
@@ -1017,13 +1017,13 @@ EndThisSub:
             dr = cmdData.ExecuteReader
             If dr.Read Then
                 Zasobnik = IIf(Val(dr("FULLEDI_AutoPrint") & "") = 1, True, False)
-                StaniceTisku = Trim(dr("FULLEDI_AutoPrintStation"))
+                StaniceTisku = Trim(dr("FULLEDI_AutoPrintStation") & "")
                 ZasobnikTisku = Val(dr("FULLEDI_AutoPrintSpecIDReport") & "")
             End If
             dr.Close()
             ' Auto-printing follows the warehouse's FULLEDI settings, and the slip is then marked
             ' printed.
-            If Zasobnik = True Then
+            If Zasobnik = True And IDDoklad > 0 Then
                 Core.Shared.Print.Print.PrintOnVirtualServer(ZasobnikTisku, "Výdejka", IDDoklad, "", "", "", "", 1, StaniceTisku)
                 Tisknuto(IDDoklad) = True
             End If
@@ -1130,12 +1130,12 @@ EndThisSub:
             ' RateDivide False: foreign 10 at rate 26 gives base 260.
             If Zpusob = ZpusbZmenyKurzu.PonechatCiziMenu Then
                 If Not Core.Shared.Setting.SettingForMenaKurz.RateDivide Then
-                    ' Base unit VAT is rebuilt from the foreign VAT total divided by
+                    ' Base unit VAT is rebuilt from the foreign VAT total divided by the absolute
                     ' Mnozstvi_Vydej, because the item writers here store no foreign unit VAT.
                     cmdPrepocet.CommandText = "UPDATE      DOKLADY_Polozky SET " & _
                                               "            Cena_MJ=Cena_MJ_Cizi * " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem=Cena_Celkem_Cizi * " & Database.cSQLnum(KurzNovy) & ", " & _
-                                              "                   Cena_MJ_DPH= (Cena_Celkem_DPH_Cizi / Mnozstvi_Vydej) * " & Database.cSQLnum(KurzNovy) & ", " & _
+                                              "                   Cena_MJ_DPH= (Cena_Celkem_DPH_Cizi / ABS(Mnozstvi_Vydej)) * " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem_DPH=Cena_Celkem_DPH_Cizi * " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_MJ_PoSleve=Cena_MJ_PoSleve_Cizi * " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem_PoSleve=Cena_Celkem_PoSleve_Cizi * " & Database.cSQLnum(KurzNovy) & ", " & _
@@ -1145,7 +1145,7 @@ EndThisSub:
                     cmdPrepocet.CommandText = "UPDATE      DOKLADY_Polozky SET " & _
                                               "            Cena_MJ=Cena_MJ_Cizi / " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem=Cena_Celkem_Cizi / " & Database.cSQLnum(KurzNovy) & ", " & _
-                                              "                   Cena_MJ_DPH= (Cena_Celkem_DPH_Cizi / Mnozstvi_Vydej) / " & Database.cSQLnum(KurzNovy) & ", " & _
+                                              "                   Cena_MJ_DPH= (Cena_Celkem_DPH_Cizi / ABS(Mnozstvi_Vydej)) / " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem_DPH=Cena_Celkem_DPH_Cizi / " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_MJ_PoSleve=Cena_MJ_PoSleve_Cizi / " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem_PoSleve=Cena_Celkem_PoSleve_Cizi / " & Database.cSQLnum(KurzNovy) & ", " & _
