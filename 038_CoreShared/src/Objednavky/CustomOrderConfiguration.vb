@@ -321,11 +321,12 @@ Namespace Objednavky
                         ' a NULL in any of them throws and stops loading. The Val(... & "")
                         ' columns turn NULL into 0.
                         Dim _Rule As New CustomOrderConfigurationItemBasic(CInt(dr("ID")), CInt(dr("IDSklad")), CInt(dr("IDStredisko")), CInt(dr("SortIndex")), CInt(dr("IDWhsOption")), Val(dr("OrderHourFrom") & ""), Val(dr("OrderMinuteFrom") & ""), Val(dr("OrderHour") & ""), Val(dr("OrderMinute") & ""), Val(dr("IDDoprava") & ""), IIf(Val(dr("EnableQtyAlternative") & "") = 1, True, False), IIf(Val(dr("EnableTimeAlternative") & "") = 1, True, False), dr("ValidMo") = 1, dr("ValidTu") = 1, dr("ValidWe") = 1, dr("ValidTh") = 1, dr("ValidFr") = 1, dr("ValidSa") = 1, dr("ValidSu") = 1)
-                        ' The key is SortIndex and rule ID joined as a string. The SortedList
-                        ' orders it as text, not as numbers, so "10_5" comes before "2_7". A
+                        ' The key is SortIndex, padded with leading zeros, and rule ID joined as a
+                        ' string. The SortedList orders it as text, and the padding makes that
+                        ' text order follow the numeric SortIndex. A
                         ' repeated key makes Add throw, and the Catch then ends loading with later
                         ' rules and order types missing.
-                        iCustomOrder_BasicConfiguration.Add(_Rule.SortIndex & "_" & _Rule.IDRule, _Rule)
+                        iCustomOrder_BasicConfiguration.Add(Format(_Rule.SortIndex, "0000000000") & "_" & _Rule.IDRule, _Rule)
                     Loop
                     Database.Close(dr, cmd)
 
