@@ -68,7 +68,7 @@ Public Class Objednavka
                 ' Only a stored value of exactly 1 counts as global pricing.
                 Dim GlobalPricing As Boolean = CBool(r.Item("globalpricing") = 1)
 
-                If mj > 0 Then
+                If CInt(mj) > 0 Then
                     ' CInt rounds to nearest, half to even, so 2.5 gives 2 and 3.5 gives 4.
                     Dim newOrderItem As New RALMETEC.PotentialOrderItem(isThisCurrentProdukt, id_produkt, id_sklad, CInt(mj), GlobalPricing)
                     potentialOrderItems.Add(newOrderItem)
@@ -87,7 +87,7 @@ Public Class Objednavka
     Public Shared Function GetPotentialOrderItems(ByVal IDProdukt As Integer, ByVal IDSklad As Integer, ByVal IDWhsOption As Enums.CustomOrderLimitationOptions, ByVal HourFrom As Integer, ByVal MinuteFrom As Integer, ByVal Hour As Integer, ByVal Minute As Integer) As List(Of RALMETEC.PotentialOrderItem)
         Dim skipSearch As Boolean = False
         If Hour < 0 Or Minute < 0 Then skipSearch = True
-        If Not skipSearch And Hour > 0 Or Minute > 0 Then
+        If Not skipSearch And (Hour > 0 Or Minute > 0) Then
             ' Times are minutes since local midnight, so 14:35 becomes 875.
             Dim current As Integer = Now.Hour * 60 + Now.Minute
             Dim iHourFrom As Integer = HourFrom * 60 + MinuteFrom
