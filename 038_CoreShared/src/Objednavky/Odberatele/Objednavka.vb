@@ -42,6 +42,7 @@ Public Class Objednavka
                 clsParams.iVirtualServerName = Trim(dr.Item("Print_VSName") & "")
             End If
         Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             Close(dr, Server)
         End Try
@@ -94,10 +95,13 @@ Public Class Objednavka
                     " ,            Je_Vyrizeno=0 , " & vbTab & vbTab & vbTab & "ID_Uzivatel= -61, " & vbTab & vbTab & vbTab & "ID_OdeslaniZpusob=" & orderType & _
                     " WHERE      ID=" & NewID
             Server = New IxlezaSQLCommand(InsertSQL, Connection)
-            Server.ExecuteNonQuery(10)
+            Try
+                Server.ExecuteNonQuery(10)
+            Finally
+                Close(Server)
+            End Try
 
             Create = NewID
-            Close(Server)
 
             ImportInfoDodavatel(NewID, IDKontakt, HlavniMena)
             ImportInfoOdberatel(NewID, IDKontakt)
@@ -218,8 +222,11 @@ Public Class Objednavka
                     "WHERE      ID=" & NewID
 
         Server = New IxlezaSQLCommand(InsertSQL, Connection)
-        Server.ExecuteNonQuery(10)
-        Close(Server)
+        Try
+            Server.ExecuteNonQuery(10)
+        Finally
+            Close(Server)
+        End Try
 
         Create_Eshop = NewID
 
@@ -255,6 +262,7 @@ Public Class Objednavka
                 Close(Server)
             End With
         Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
@@ -274,6 +282,7 @@ Public Class Objednavka
                 Close(Server)
             End With
         Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
@@ -450,8 +459,11 @@ Public Class Objednavka
 
 
         Server = New IxlezaSQLCommand(InsertSQL, Database.Connection)
-        Server.ExecuteNonQuery(10)
-        Close(Server)
+        Try
+            Server.ExecuteNonQuery(10)
+        Finally
+            Close(Server)
+        End Try
 
         Return NewID
 
@@ -577,6 +589,7 @@ Public Class Objednavka
                                                      StrDup(6, vbTab) & "GetDate() , " & _
                                                      StrDup(6, vbTab) & "0  "
                     .ExecuteNonQuery(10)
+                    AddToFastRelease = True
                 End With
 
             End If
