@@ -18,11 +18,13 @@ Public Class Partner
             Dim Info As New InterfaceDefinition.RALMETECPartners.NastaveniPartnera
             Info.ID = IDPartner
             With Info
+                Dim SQLCom As SqlCommand = Nothing
+                Dim data As SqlDataReader = Nothing
                 Try
                     ' The with (nolock) hint reads without waiting for locks, so uncommitted
                     ' changes can appear in the result.
-                    Dim SQLCom = New SqlCommand("SELECT * from SYSTEM_Kontakty with (nolock) where ID=" & IDPartner, Connection)
-                    Dim data As SqlDataReader = SQLCom.ExecuteReader()
+                    SQLCom = New SqlCommand("SELECT * from SYSTEM_Kontakty with (nolock) where ID=" & IDPartner, Connection)
+                    data = SQLCom.ExecuteReader()
                     If data.Read Then
                         ' The name comes through Nazev on the GetDistributorData connection, so a
                         ' site shows its head office name. All other fields come from this row on
@@ -74,7 +76,6 @@ Public Class Partner
                         .Poznamka = ""
                         .ZkratkaDodavatele = ""
                     End If
-                    Close(data, SQLCom)
                 Catch ex As Exception
                     ' The error is shown to the user and blank values are returned, so callers
                     ' never see the exception.
@@ -94,9 +95,12 @@ Public Class Partner
                     .kontakt_Www = ""
                     .nums_DIC = ""
                     .nums_ICO = ""
+                    .nums_DIC2 = ""
                     .SpisovaZnacka = ""
                     .Poznamka = ""
                     .ZkratkaDodavatele = ""
+                Finally
+                    Close(data, SQLCom)
                 End Try
             End With
             Return Info
