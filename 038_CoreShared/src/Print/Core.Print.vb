@@ -50,11 +50,13 @@ Public Class Print
             com.Parameters.AddWithValue("@Qry5", cQry5 & "")
             If com.ExecuteNonQuery > 0 Then res = True Else res = False
             Database.Close(com)
+            com = Nothing
             ' The event is logged only after the row is written. If logging throws, the function
             ' returns False even though the job is already queued.
             Events.UI.AddEvent(InterfaceDefinition.Enums.Events.NETPRINT_DocumnetSpooled)
         Catch
             res = False
+            If com IsNot Nothing Then Database.Close(com)
             ' Exit Function returns the Boolean default, False.
             Exit Function
         End Try
