@@ -25,8 +25,11 @@ Public Class Service
     ''' </summary>
     Public Shared Sub VerifySetID(ByVal ID As Integer, ByVal IDUzivatel As Integer, ByVal DefaultValue As String)
         Dim P As New SqlClient.SqlCommand("IF NOT EXISTS(SELECT * FROM GLOBAL_Setting_User WHERE  SET_ID=" & ID & " AND SET_IDUser=" & IDUzivatel & ") BEGIN INSERT INTO GLOBAL_Setting_User (SET_ID, SET_IDUser, SET_VALUE)  SELECT " & ID & "," & IDUzivatel & ",'" & Database.CorrectSQLString(DefaultValue, 50) & "' END ", Database.Connection)
-        P.ExecuteNonQuery()
-        Database.Close(P)
+        Try
+            P.ExecuteNonQuery()
+        Finally
+            Database.Close(P)
+        End Try
     End Sub
 
 End Class
