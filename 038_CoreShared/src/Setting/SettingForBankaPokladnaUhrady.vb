@@ -20,8 +20,8 @@ Public Class SettingForBankaPokladnaUhrady
     ''' <returns>Vrací plně obsazený objekt BankovniUcet</returns>
     Public Shared ReadOnly Property BankovniUcet(idKontakt As Integer, MenaUctu As Integer) As NastaveniBankovnihoUctu
         Get
-            ' The empty Catch below swallows every failure, so callers always get a structure,
-            ' filled only as far as the code got before the error.
+            ' Every failure goes on to the caller, after the reader and command are closed in
+            ' Finally.
             Dim Ucet As New NastaveniBankovnihoUctu
             Dim cmSCL As New SqlCommand
             Dim dr As SqlDataReader = Nothing
@@ -145,8 +145,6 @@ Public Class SettingForBankaPokladnaUhrady
                 dr.Close()
                 Exit Try
 
-
-            Catch ex As Exception
 
             Finally
                 Database.Close(dr, cmSCL)
