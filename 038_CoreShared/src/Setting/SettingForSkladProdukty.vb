@@ -137,9 +137,11 @@ Public Class SettingForSkladProdukty
     Public Shared Property KartaSluzbyMerneJednotky As Integer
         Get
             Dim cmScl As New SqlClient.SqlCommand("SELECT SET_VALUE from Z_SYSTEM_GLOBAL_SETTING with (nolock) where SET_ID=22", Connection)
-            ' Unlike the other unit setting, this getter has no 0 to -1 mapping. A missing row
-            ' returns 0, even though the setter seeds the row with "-1".
+            ' Like the other unit setting, a missing row or a stored 0 comes back as -1.
             Dim Vysledek As Integer = Val(cmScl.ExecuteScalar & "")
+            If Vysledek = 0 Then
+                Vysledek = -1
+            End If
             Close(cmScl)
             Return (Vysledek)
         End Get
