@@ -8,10 +8,10 @@ Public Class Sidlo
     Public Shared ReadOnly Property AdresaSidla() As RALMETECPartners.Adresa
         Get
             Dim retAdr As New RALMETECPartners.Adresa
+            Dim rd As SqlClient.SqlDataReader = Nothing
+            Dim cmd As New SqlClient.SqlCommand
             Try
                 With retAdr
-                    Dim cmd As New SqlClient.SqlCommand
-                    Dim rd As SqlClient.SqlDataReader
                     cmd = New SqlClient.SqlCommand
 
                     ' Head office data is always row ID=1. No row leaves every field blank and
@@ -85,11 +85,13 @@ Public Class Sidlo
                         .SpisZnacka3 = ""
                         .SpisZnacka4 = ""
                     End If
-                    ' An exception anywhere above skips this Close and returns the object with
-                    ' whatever fields were filled so far.
+                    ' An exception anywhere above skips this Close; the Catch below closes the
+                    ' reader and its connection and passes the exception on.
                     Database.Close(rd, cmd)
                 End With
             Catch
+                Database.Close(rd, cmd)
+                Throw
             End Try
             Return retAdr
         End Get
@@ -122,6 +124,8 @@ Public Class Sidlo
     Public Shared ReadOnly Property AdresaProvozovny(ByVal ID As Integer) As RALMETECPartners.Adresa
         Get
             Dim retAdr As New RALMETECPartners.Adresa
+            Dim rd As SqlClient.SqlDataReader = Nothing
+            Dim cmd As New SqlClient.SqlCommand
             Try
                 ' IDs below 1 never query PROVOZOVNY and just return the head office address.
                 If ID < 1 Then
@@ -133,8 +137,6 @@ Public Class Sidlo
                 End If
 
                 With retAdr
-                    Dim cmd As New SqlClient.SqlCommand
-                    Dim rd As SqlClient.SqlDataReader
                     cmd = New SqlClient.SqlCommand
 
                     cmd = New SqlClient.SqlCommand("SELECT * FROM PROVOZOVNY with (nolock) WHERE ID=" & ID, Database.Connection)
@@ -177,7 +179,8 @@ Public Class Sidlo
                     Database.Close(rd, cmd)
                 End With
             Catch ex As Exception
-
+                Database.Close(rd, cmd)
+                Throw
             End Try
             Return retAdr
         End Get
