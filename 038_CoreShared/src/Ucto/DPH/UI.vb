@@ -11,9 +11,12 @@ Public Class UI
 
         strSQL = "SELECT Hodnota from GLOBAL_DPH_Sazby with (nolock) WHERE ID=" & IDSazba
         Dim cmdDPH As SqlClient.SqlCommand = New SqlClient.SqlCommand(strSQL, Database.Connection)
-        ' The ID is not checked here; when no row matches, an empty string goes to cSysnum.
-        Sazba = Database.cSysnum(cmdDPH.ExecuteScalar() & "")
-        Database.Close(cmdDPH)
+        Try
+            ' The ID is not checked here; when no row matches, an empty string goes to cSysnum.
+            Sazba = Database.cSysnum(cmdDPH.ExecuteScalar() & "")
+        Finally
+            Database.Close(cmdDPH)
+        End Try
 
         Return Sazba
     End Function
