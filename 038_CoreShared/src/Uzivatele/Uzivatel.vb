@@ -73,13 +73,9 @@ Public Class UI
             MyDataReader.Close()
 
 
-        Catch ex As Exception
-            ' Any failure returns an empty list without passing the error on, so callers cannot
-            ' tell an error from a branch with no recipients.
-            Return New List(Of Integer)
         Finally
-            ' Also runs after the Return in Catch, so the reader and command are closed on every
-            ' path.
+            ' An error goes on to the caller, so it is not mistaken for a branch with no recipients;
+            ' the reader and command are closed on every path.
             Database.Close(MyDataReader, cmdMySql)
         End Try
 
@@ -146,11 +142,9 @@ Public Class UI
             MyDataReader.Close()
 
 
-        Catch ex As Exception
-            ' As in the branch version, an error gives an empty list, the same result as having no
-            ' active users.
-            Return New List(Of Integer)
         Finally
+            ' As in the branch version, an error goes on to the caller, so it is not mistaken for
+            ' having no active users.
             Database.Close(MyDataReader, cmdMySql)
         End Try
 
