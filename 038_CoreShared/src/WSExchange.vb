@@ -135,9 +135,10 @@ Public Class WSExchange
                     colgroups = New Collection()
                     colgroups.Add(IDGroup)
                     ' The search is for this one group with the customer's warehouse. Only the
-                    ' first product of the result is priced; an empty result throws and ends the
-                    ' loop.
+                    ' first product of the result is priced; an item with an empty result gets no
+                    ' price.
                     prices = NETCore.Produkty.Produkty.GetCatalogItemDetails_Priorized(colgroups, SSV, CustomerID, -1, SupplierID)
+                    If prices.Count = 0 Then Continue For
 
                     colprods = New Collection()
                     colprods.Add((prices.Item(1).IDProdukt))
