@@ -109,8 +109,11 @@ Public Class Currency
             Dim Kurz As Double = 1
             MyCommand = New SqlClient.SqlCommand("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=8", Database.Connection)
 
-            OUTPut = CInt(Val(MyCommand.ExecuteScalar & ""))
-            Database.Close(MyCommand)
+            Try
+                OUTPut = CInt(Val(MyCommand.ExecuteScalar & ""))
+            Finally
+                Database.Close(MyCommand)
+            End Try
 
             Return OUTPut
 
