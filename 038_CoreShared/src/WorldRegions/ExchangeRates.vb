@@ -519,7 +519,7 @@ Public Class ExchangeRates
                                                     "FROM         GLOBAL_KurzyMen_Platne " & _
                                                     "WHERE       ID_TypObdobi=" & CStr(InterfaceDefinition.Periody.Enums.Perioda.Tyden) & " AND " & _
                                                     "                    W=" & CStr(ExchangeRates.GetWOY_WeekNumber(Datum)) & " AND " & _
-                                                    "                    R=" & CStr(Datum.Year) & " AND " & _
+                                                    "                    R=" & CStr(If(Datum.Month = 1 AndAlso ExchangeRates.GetWOY_WeekNumber(Datum) > 50, Datum.Year - 1, Datum.Year)) & " AND " & _
                                                     "                    ID_Mena=" & CStr(IDCurrency)
                         Else
 
