@@ -3,10 +3,11 @@ Public Class Convert
     Public Shared Function NUMERIC_GetFromString(ByVal cNum As String) As Double
         Dim res As Double
         Try
-            ' Underscores and spaces are dropped. The first try turns commas into dots and the
+            ' Underscores and spaces are dropped. The first try turns commas into the current
+            ' culture's decimal separator and the
             ' second turns dots into commas, so whichever separator the current culture expects
             ' can parse. Text that parses neither way gives 0.
-            res = CDbl(Replace(Replace(Replace(cNum, "_", ""), " ", ""), ",", "."))
+            res = CDbl(Replace(Replace(Replace(cNum, "_", ""), " ", ""), ",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
         Catch
             Try
                 res = CDbl(Replace(Replace(Replace(cNum, "_", ""), " ", ""), ".", ","))
