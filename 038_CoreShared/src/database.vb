@@ -114,9 +114,11 @@ Public Class Database
                 cm.CommandTimeout = 1
                 ' The server time is discarded; the query only proves the server answers.
                 Dim t As Date = cm.ExecuteScalar
+                iConnectionList.RemoveAll(Function(c) c.State = ConnectionState.Closed)
                 iConnectionList.Add(conn)
                 Return conn
             Catch ex As Exception
+                conn.Dispose()
                 If Attempt < 3 Then Return Connection(Attempt + 1, Pooling) Else ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod()) : Return Nothing
             End Try
 
@@ -335,6 +337,7 @@ Public Class Database
     ''' </summary>
     Public Shared Function cStringDate(ByVal d As Object, ByVal [Format] As String, ByVal NullText As String) As String
         Try
+            If d Is Nothing OrElse IsDBNull(d) Then Return NullText
             Return Strings.Format(d, [Format])
         Catch
             Return NullText
