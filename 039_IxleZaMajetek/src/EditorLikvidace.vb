@@ -37,6 +37,7 @@ Public Class EditorLikvidace
             Core.NETCore.Estates.Estate.AddPohybMajetku(Core.NETCore.Database.NewID("MAJETEK_Pohyby"), CInt(Synaptic_Majetek1.Grd.Selected.Rows(i).Cells("ID").Value), 7, iIDLikvidace, Core.CurrentConnection.mdCurrent.User.ID, Core.DateTime.ServerDateTime.ServerDate, "0.00", fDuvodVyrazeni.txtPoznamka.Text, -1)
 
 
+            fDuvodVyrazeni.Dispose()
             fDuvodVyrazeni = Nothing
         Next
 
