@@ -34,7 +34,7 @@ Public Class FrmClenKomise
         Dim oCmd As New System.Data.SqlClient.SqlCommand( _
             "UPDATE MAJETEK_Likvidace_Komise SET ID_Likvidace=" & iIDLikvidace & ", " & _
             "Osoba='" & Core.NETCore.Database.CorrectSQLString(Me.CboOsoba.Text, 80) & "', " & _
-            "ID_Osoba=" & Me.CboOsoba.SelectedItem.DataValue & " WHERE ID=" & iIDClen, _
+            "ID_Osoba=" & If(Me.CboOsoba.SelectedItem Is Nothing, "NULL", Me.CboOsoba.SelectedItem.DataValue & "") & " WHERE ID=" & iIDClen, _
             Core.NETCore.Database.Connection())
         oCmd.ExecuteNonQuery()
         Core.NETCore.Database.Close(oCmd)
