@@ -311,6 +311,8 @@ Public Class FrmList_Majetek
             End Select
 
         Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            If e.Tool.Key = "Delete" Then Nacist()
         End Try
 
     End Sub
