@@ -83,9 +83,9 @@ Partial Public Class FrmMajetek
             Nacist_Povahy(Val(MyReader.Item("ID_Povaha") & ""))
 
 
-            Dim Cena As Integer
-            Dim Cena2 As Integer
-            Dim Cena3 As Integer
+            Dim Cena As Double
+            Dim Cena2 As Double
+            Dim Cena3 As Double
 
             ' The remainder box shows the input price minus GetCenuZustatku. For example, 120000 -
             ' 45000 = 75000.
