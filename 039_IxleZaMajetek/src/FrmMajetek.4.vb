@@ -14,6 +14,7 @@ Partial Public Class FrmMajetek
 
     Private Sub UpdateOdpisovaSkupina()
         ' Saves the selected group's DataValue, converted to Integer, to the asset held in ID.
+        If cboOdpisovaSkupina.SelectedItem Is Nothing Then Return
         Estate.UpdateOdpisovaSkupina(ID, CInt(cboOdpisovaSkupina.SelectedItem.DataValue))
     End Sub
 
