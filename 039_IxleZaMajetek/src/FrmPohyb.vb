@@ -23,6 +23,7 @@ Public Class FrmPohyb
         Dim cmd As SqlClient.SqlCommand = New SqlClient.SqlCommand("SELECT * from MAJETEK_Pohyby WHERE ID=@ID", Core.NETCore.Database.Connection)
         cmd.Parameters.AddWithValue("@ID", iIDPohyb)
         Dim sdr As SqlClient.SqlDataReader = cmd.ExecuteReader
+        Try
         If sdr.Read Then
             ' Appending "" turns DBNull into an empty string, which Val reads as 0, so a null kind
             ' selects nothing.
@@ -53,7 +54,9 @@ Public Class FrmPohyb
                 DT_Od.Value = Now
             End If
         End If
-        Core.NETCore.Database.Close(sdr, cmd)
+        Finally
+            Core.NETCore.Database.Close(sdr, cmd)
+        End Try
         SetTlacitka()
     End Sub
 
@@ -139,7 +142,12 @@ Public Class FrmPohyb
 
     Private Function ValidateForm() As Boolean
         If DT_Od.Value Is Nothing Then
-            MsgboxTranslated(StringID.picVyplnteDatum, MsgBoxStyle.OkOnly + DT_Od.Focus())
+            MsgboxTranslated(StringID.picVyplnteDatum, MsgBoxStyle.OkOnly)
+            DT_Od.Focus()
+            Return False
+        End If
+        If CboDruh.SelectedItem Is Nothing Then
+            CboDruh.Focus()
             Return False
         End If
 
@@ -202,6 +210,7 @@ Public Class FrmPohyb
     Private Sub BtnCisSkupina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCisSkupina.Click
         Dim PohybI As FrmSeznamPohybuMajetku = New IxleZa.Majetek.FrmSeznamPohybuMajetku
         PohybI.ShowDialog()
+        PohybI.Dispose()
     End Sub
 
 End Class
