@@ -36,6 +36,7 @@ Public Class FrmPrideleni
     Public Sub Nacist()
         Dim Cmd As New SqlCommand("SELECT * from MAJETEK_Prideleni WHERE ID=" & iIDPrideleni, Database.Connection)
         Dim Dr As SqlDataReader = Cmd.ExecuteReader
+        Try
         If Dr.Read Then
             ' Appending "" turns a DBNull into 0 instead of throwing.
             Users.UI.FillListOfUsers(CboOsoba, CInt(Val(Dr("ID_Osoba") & "")), Users.Enums.UserTypes.All, False, False, False)
@@ -59,7 +60,9 @@ Public Class FrmPrideleni
             End If
 
         End If
-        Database.Close(Dr, Cmd)
+        Finally
+            Database.Close(Dr, Cmd)
+        End Try
         SetTlacitka()
     End Sub
 
@@ -73,7 +76,7 @@ Public Class FrmPrideleni
                                   "Poznamka=@Poznamka, " & _
                                   "ID_Osoba=@ID_Osoba" & _
                                   " WHERE ID=" & iIDPrideleni, Database.Connection)
-        Cmd.Parameters.AddWithValue("@DatumVraceno", If(DT_Vraceno.Value, ""))
+        Cmd.Parameters.AddWithValue("@DatumVraceno", If(DT_Vraceno.Value, CObj(DBNull.Value)))
         Cmd.Parameters.AddWithValue("@Osoba", CboOsoba.Text & "")
         Cmd.Parameters.AddWithValue("@Poznamka", TxtPoznamka.Text & "")
         ' Stores -1 when the typed name matches no list item.
@@ -94,11 +97,13 @@ Public Class FrmPrideleni
 
     Private Function ValidateForm() As Boolean
         If Trim(CboOsoba.Text & "") = "" Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(171), CType(CInt(CboOsoba.Focus), MsgBoxStyle), Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(171), MsgBoxStyle.OkOnly, Nothing, "")
+            CboOsoba.Focus()
             Return False
         End If
         If DT_Od.Value Is Nothing Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(172), CType(CInt(DT_Od.Focus), MsgBoxStyle), Nothing, "")
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(172), MsgBoxStyle.OkOnly, Nothing, "")
+            DT_Od.Focus()
             Return False
         End If
         Return True
