@@ -89,7 +89,8 @@ Public Class FrmPrislusenstvi
 
     Private Function ValidateForm() As Boolean
         If Trim(CboPrislusenstvi.Text & "") = "" Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(173), CType(CboPrislusenstvi.Focus(), MsgBoxStyle), Nothing, "")
+            CboPrislusenstvi.Focus()
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(173), MsgBoxStyle.Exclamation, Nothing, "")
             Return False
         End If
 
@@ -152,7 +153,9 @@ Public Class FrmPrislusenstvi
         Dim ciz As New Core.Ciselniky.Ciselnik
         Dim newid As Core.CoreOld.structure_CntrResponse
 
-        newid = Core.Ciselniky.Ciselnik.GetCiselnik(20, CInt(Val(cboMJednotky.SelectedItem.DataValue)), Me, "")
+        Dim iMJ As Integer = -1
+        If cboMJednotky.SelectedItem IsNot Nothing Then iMJ = CInt(Val(cboMJednotky.SelectedItem.DataValue))
+        newid = Core.Ciselniky.Ciselnik.GetCiselnik(20, iMJ, Me, "")
         ' A returned ID of -1 means nothing was chosen, so the list is left as it is.
         If newid.cn_ID <> -1 Then
             Core.NETCore.Ciselniky.Ciselnik.FillList(20, cboMJednotky, 1, newid.cn_ID, False, " ", Core.CoreOld.enums_CntrSortType.None, Core.CoreOld.enums_CntrSortOrder.Ascending)
