@@ -170,6 +170,7 @@ Public Class Majetek_Likvidace_Polozky
             Case Else
                 UltraToolbarsManager1.Tools("Karta").SharedProps.Enabled = False
                 UltraToolbarsManager1.Tools("Delete").SharedProps.Enabled = True
+                UltraToolbarsManager1.Tools("EditDuvod").SharedProps.Enabled = False
         End Select
 
     End Sub
