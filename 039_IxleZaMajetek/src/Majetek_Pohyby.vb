@@ -176,12 +176,12 @@ Public Class Majetek_Pohyby
         If Ixleza.Controls.UI.MsgboxTranslated("Opravdu si přejete odstranit vybrané záznamy?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
 
         ' Each row is deleted by its own command with no transaction. If one fails, rows deleted
-        ' before it stay deleted. The exception reaches ToolClick, which discards it, so
-        ' ItemsChange and the reload are skipped.
+        ' before it stay deleted. The exception reaches ToolClick, which reports it, raises
+        ' ItemsChange and reloads the list.
         For iI = 0 To Me.Grd.Selected.Rows.Count - 1
             ' Kind 8 is the entry-price movement. The asset price is reset before the row is
             ' deleted.
-            If Me.Grd.Selected.Rows(iI).Cells("ID_Druh").Value = 8 Then
+            If Val(Me.Grd.Selected.Rows(iI).Cells("ID_Druh").Value & "") = 8 Then
                 UpdateVstupniCena()
             End If
 
@@ -226,7 +226,11 @@ Public Class Majetek_Pohyby
                     Nacist()
             End Select
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            If e.Tool.Key = "Delete" Then
+                RaiseEvent ItemsChange()
+                Nacist()
+            End If
         End Try
 
     End Sub
