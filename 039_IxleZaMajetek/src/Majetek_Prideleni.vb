@@ -155,12 +155,6 @@ Private Sub Set_Tlacitka()
 End Sub
 
 Public Sub Add()
-    ' Přidáme nový řádek do tabulky Uživatelé
-    Dim NewID As Integer = Database.NewID("UZIVATELE")
-    Dim Cmd As New SqlCommand("UPDATE UZIVATELE SET Jmeno='Nový uživatel' WHERE ID=" & NewID, Database.Connection)
-    Cmd.ExecuteNonQuery()
-    Database.Close(Cmd)
-
     ' The record ID is taken before the dialog opens. True marks a new record, and the grid
     ' reloads only when the dialog returns OK.
     Dim Frm As New FrmPrideleni(Database.NewID("MAJETEK_Prideleni"),iIDMajetek,True)
@@ -205,6 +199,7 @@ Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As I
         End Select
 
     Catch ex As Exception
+        ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
     End Try
 End Sub
 
