@@ -161,7 +161,8 @@ Public Class Majetek_Prislusenstvi
 
             End Select
         Catch ex As Exception
-
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Nacist()
         End Try
     End Sub
 
