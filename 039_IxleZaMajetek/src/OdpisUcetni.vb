@@ -68,13 +68,20 @@ Public Class OdpisUcetni
         ' and the grid is not reloaded. With nothing selected, only the reload runs.
         If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(170), MsgBoxStyle.YesNo) = Yes Then
             Dim sqlcomm As SqlCommand
-            For i As Integer = 0 To grd.Selected.Rows.Count - 1
-                sqlcomm = New SqlCommand("DELETE MAJETEK_Odpisy WHERE ID=@ID", Database.Connection)
-                sqlcomm.Parameters.AddWithValue("@ID", grd.Selected.Rows(i).Cells("ID").Value)
-                sqlcomm.ExecuteNonQuery()
-                Database.Close(sqlcomm)
-            Next
-            Nacist(iIDMajetek)
+            Try
+                For i As Integer = 0 To grd.Selected.Rows.Count - 1
+                    sqlcomm = New SqlCommand("DELETE MAJETEK_Odpisy WHERE ID=@ID", Database.Connection)
+                    Try
+                        sqlcomm.Parameters.AddWithValue("@ID", grd.Selected.Rows(i).Cells("ID").Value)
+                        sqlcomm.ExecuteNonQuery()
+                    Finally
+                        Database.Close(sqlcomm)
+                    End Try
+                Next
+                Nacist(iIDMajetek)
+            Catch ex As Exception
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            End Try
         End If
     End Sub
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
