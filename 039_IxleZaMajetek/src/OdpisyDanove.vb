@@ -41,23 +41,25 @@ Public Class OdpisyDanove
     End Sub
 
     Private Sub Add()
-        Dim pOdpis As AddDanovyOdpis = New AddDanovyOdpis(Core.NETCore.Database.NewID("MAJETEK_Odpisy"), iIDMajetek, True)
-        pOdpis.ShowDialog()
-        ' Reloads only on OK, so cancelling leaves the grid as it is.
-        If pOdpis.DialogResult = Windows.Forms.DialogResult.OK Then
-            nacist(iIDMajetek)
-        End If
+        Using pOdpis As AddDanovyOdpis = New AddDanovyOdpis(Core.NETCore.Database.NewID("MAJETEK_Odpisy"), iIDMajetek, True)
+            pOdpis.ShowDialog()
+            ' Reloads only on OK, so cancelling leaves the grid as it is.
+            If pOdpis.DialogResult = Windows.Forms.DialogResult.OK Then
+                nacist(iIDMajetek)
+            End If
+        End Using
     End Sub
 
     Private Sub Edit()
         ' Edit only runs with exactly one selected row, so a double-click with none or several
         ' selected does nothing.
         If grd.Selected.Rows.Count = 1 Then
-            Dim pOdpis As AddDanovyOdpis = New AddDanovyOdpis(grd.Selected.Rows(0).Cells("ID").Value, iIDMajetek, False)
-            pOdpis.ShowDialog()
-            If pOdpis.DialogResult = Windows.Forms.DialogResult.OK Then
-                nacist(iIDMajetek)
-            End If
+            Using pOdpis As AddDanovyOdpis = New AddDanovyOdpis(grd.Selected.Rows(0).Cells("ID").Value, iIDMajetek, False)
+                pOdpis.ShowDialog()
+                If pOdpis.DialogResult = Windows.Forms.DialogResult.OK Then
+                    nacist(iIDMajetek)
+                End If
+            End Using
         End If
     End Sub
 
@@ -70,8 +72,14 @@ Public Class OdpisyDanove
         ' grid still reloads.
         For i As Integer = 0 To grd.Selected.Rows.Count - 1
             sqlCmd = New SqlClient.SqlCommand("DELETE MAJETEK_Odpisy WHERE ID=@ID", Core.NETCore.Database.Connection)
-            sqlCmd.Parameters.AddWithValue("@ID", grd.Selected.Rows(i).Cells("ID").Value)
-            sqlCmd.ExecuteNonQuery()
+            Try
+                sqlCmd.Parameters.AddWithValue("@ID", grd.Selected.Rows(i).Cells("ID").Value)
+                sqlCmd.ExecuteNonQuery()
+            Catch ex As Exception
+                Core.NETCore.Database.Close(sqlCmd)
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+                Exit Sub
+            End Try
             Core.NETCore.Database.Close(sqlCmd)
         Next
         nacist(iIDMajetek)
