@@ -342,7 +342,7 @@ Public Class Synaptic_Majetek
             End Select
 
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
 
     End Sub
@@ -418,6 +418,7 @@ Public Class Synaptic_Majetek
 
         Dim SQLCMD As New SqlClient.SqlCommand("SELECT * from MAJETEK order by Datum_Porizeni ", Connection)
         Dim sdr As SqlClient.SqlDataReader = SQLCMD.ExecuteReader
+        Try
 
         Dim SqlCmdU As SqlClient.SqlCommand
         Dim datePorizeni As Date
@@ -438,7 +439,9 @@ Public Class Synaptic_Majetek
 
         End While
 
-        Close(sdr, SQLCMD)
+        Finally
+            Close(sdr, SQLCMD)
+        End Try
 
         Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(179), MsgBoxStyle.Information, Nothing, "")
 
