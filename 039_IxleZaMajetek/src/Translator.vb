@@ -128,7 +128,7 @@ Public Class Translator
                 Case 36
                     Return New String() {"Poznámka :", "Uwaga", "", "", "", "", "", ""}(ActiveLanguage)
                 Case 37
-                    Return New String() {"Uložit", "", "Zapisz", "", "", "", "", ""}(ActiveLanguage)
+                    Return New String() {"Uložit", "Zapisz", "", "", "", "", "", ""}(ActiveLanguage)
                 Case 38
                     Return New String() {"Zavřít", "Zamknij", "", "", "", "", "", ""}(ActiveLanguage)
                 Case 39
