@@ -57,12 +57,14 @@ Public Class Poptavky
 
             Dim tmpCmd As New SqlClient.SqlCommand(qrySQL, Core.NETCore.Database.Connection)
             Dim tmpTable As New DataTable
-            tmpTable.Load(tmpCmd.ExecuteReader)
+            Try
+                tmpTable.Load(tmpCmd.ExecuteReader)
 
-            Grd.DataSource = tmpTable
-
-            ' Called only after Load has read the whole reader into tmpTable.
-            Core.NETCore.Database.Close(tmpCmd)
+                Grd.DataSource = tmpTable
+            Finally
+                ' Called only after Load has read the whole reader into tmpTable.
+                Core.NETCore.Database.Close(tmpCmd)
+            End Try
 
             If AxFindBar1.IsDifferentView = False Then
                 Grd.DisplayLayout.PerformAutoResizeColumns(False, Infragistics.Win.UltraWinGrid.PerformAutoSizeType.None)
