@@ -142,7 +142,7 @@ Public Class Add_Polozka_Zbozi
 
     Private Function ValidateForm() As Boolean
         ' -1 is the designer default for "no product picked".
-        If Me.Polozka_Produkt1.IDPodprodukt = -1 Then
+        If Me.Polozka_Produkt1.IDPodprodukt <= 0 Then
             MsgboxTranslated("Nevybrali jste kartu zboží.", MsgBoxStyle.Information, Nothing, "")
             Me.Polozka_Produkt1.txt_KodZbozi.Focus()
             Return False
