@@ -87,6 +87,7 @@ Namespace Odberatele
                     ' readers convert it, so either form works.
                     Me.LblVyrizuje.Tag = (Val(rd("ID_Vyrizuje") & ""))
                     Me.AX_Zakaznik1.IDKontakt = CInt(Val(rd("ID_Kontakt") & ""))
+                    Me.AX_ObchodniPripad1.IDPripad = CInt(Val(rd("ID_Pripad") & ""))
                 End If
             End If
             ' The reader must be closed before the items are loaded. On a SqlConnection without
@@ -117,7 +118,7 @@ Namespace Odberatele
                 Case False
                     Dim cmd As New SqlClient.SqlCommand("UPDATE POPTAVKY SET ID_Typ=" & 2 & _
                                                                     ", ID_Vyrizuje=" & Val(Me.LblVyrizuje.Tag & "") & _
-                                                                    ", ID_Kontakt=" & Me.AX_Zakaznik1.IDPrijemce & _
+                                                                    ", ID_Kontakt=" & Me.AX_Zakaznik1.IDKontakt & _
                                                                     ", ID_Pripad=" & Me.AX_ObchodniPripad1.IDPripad & _
                                                                     ", Adresa_DOD_Nazev='" & Core.NETCore.Database.CorrectSQLString(AdrSidla.Nazev, 500) & _
                                                                     "', Adresa_DOD_Ulice='" & Core.NETCore.Database.CorrectSQLString(AdrSidla.AdrUlice, 500) & _
@@ -163,7 +164,7 @@ Namespace Odberatele
                                                                     "', Datum=getdate(), ID_Stredisko=" & Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko & _
                                                                     ", ID_Zavedl=" & Core.CurrentConnection.mdCurrent.User.ID & _
                                                                     ", ID_Vyrizuje=" & Val(Me.LblVyrizuje.Tag & "") & _
-                                                                    ", ID_Kontakt=" & Me.AX_Zakaznik1.IDPrijemce & _
+                                                                    ", ID_Kontakt=" & Me.AX_Zakaznik1.IDKontakt & _
                                                                     ", ID_Pripad=" & Me.AX_ObchodniPripad1.IDPripad & _
                                                                     ", Adresa_DOD_Nazev='" & Core.NETCore.Database.CorrectSQLString(AdrSidla.Nazev, 500) & _
                                                                     "', Adresa_DOD_Ulice='" & Core.NETCore.Database.CorrectSQLString(AdrSidla.AdrUlice, 500) & _
