@@ -34,7 +34,7 @@ Public Class Poptavka_Polozky
             ' an empty string. The aliases Polozka, Mnozstvi, Poznamka and Pripad are looked up by
             ' name in the layout handler.
             sSQL = " SELECT     POPTAVKY_Polozky.ID,            POPTAVKY_Polozky.ID_Typ,            POPTAVKY_Polozky.ID_Poptavka,            POPTAVKY_Polozky.ID_Pripad,            POPTAVKY_Polozky.ID_Produkt,            " & _
-                    "CASE WHEN isnull(POPTAVKY_Polozky.ID_Typ,-1)=1 THEN std_Produkty.Kod_Zbozi + ' ' + std_Produkty.Nazev_Polozky + ' ' + SYSTEM_Kontakty.JeDodavatel_Zkratka " & _
+                    "CASE WHEN isnull(POPTAVKY_Polozky.ID_Typ,-1)=1 THEN std_Produkty.Kod_Zbozi + ' ' + std_Produkty.Nazev_Polozky + ' ' + isnull(SYSTEM_Kontakty.JeDodavatel_Zkratka,'') " & _
                     "WHEN isnull(POPTAVKY_Polozky.ID_Typ,-1)=2 THEN POPTAVKY_Polozky.Popis ELSE '' END as Polozka," & _
                     "            POPTAVKY_Polozky.Mnozstvi,            POPTAVKY_Polozky.Poznamka,            PRIPADY.Cislo as Pripad " & _
                     "FROM       POPTAVKY_Polozky            LEFT JOIN            SKLAD_Produkty            ON POPTAVKY_Polozky.ID_Produkt=SKLAD_Produkty.ID            LEFT JOIN            std_Produkty            ON SKLAD_Produkty.ID_Parent=std_Produkty.ID            LEFT JOIN            SYSTEM_Kontakty            ON SKLAD_Produkty.ID_Dodavatel=SYSTEM_Kontakty.ID                       LEFT JOIN            SKLAD_Produkty Sluzby            ON POPTAVKY_Polozky.ID_Produkt=Sluzby.ID                       LEFT JOIN            PRIPADY             ON POPTAVKY_Polozky.ID_Pripad=PRIPADY.ID            WHERE ID_Poptavka=@IDPoptavka"
