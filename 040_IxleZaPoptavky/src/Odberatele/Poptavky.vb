@@ -141,11 +141,13 @@ Public Class Poptavky
             cmd = New SqlCommand(sSQL, Core.NETCore.Database.Connection)
             cmd.Parameters.AddRange(params.ToArray())
             Dim dt As New DataTable
-            dt.Load(cmd.ExecuteReader())
-            Me.Grd.DataSource = dt
-
-            ' Load has already read the whole reader, so closing here loses no rows.
-            Core.NETCore.Database.Close(cmd)
+            Try
+                dt.Load(cmd.ExecuteReader())
+                Me.Grd.DataSource = dt
+            Finally
+                ' Load has already read the whole reader, so closing here loses no rows.
+                Core.NETCore.Database.Close(cmd)
+            End Try
             If Not AxFindBar1.IsDifferentView Then
                 Grd.DisplayLayout.PerformAutoResizeColumns(False, Infragistics.Win.UltraWinGrid.PerformAutoSizeType.None)
             End If
@@ -316,9 +318,9 @@ Public Class Poptavky
                 Return
             End If
         End If
-        ' This opens the first selected row. Because clicking a cell selects its row, that is
-        ' normally the clicked row. The list reloads only when Edit returns True.
-        If PCL.Edit(CInt(Grd.Selected.Rows(0).Cells("ID").Value)) Then
+        ' This opens the clicked row, whatever the selection is. The list reloads only when Edit
+        ' returns True.
+        If PCL.Edit(CInt(RowElement.Row.Cells("ID").Value)) Then
             Nacist()
         End If
     End Sub
