@@ -80,9 +80,10 @@ Public Class FrmPrehledPokladen
         Me.Cursor = Cursors.WaitCursor
         NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.WaitCursor)
         Windows.Forms.Application.DoEvents()
+        Dim cx As Data.SqlClient.SqlCommand = Nothing
+        Dim rv As SqlClient.SqlDataReader = Nothing
         Try
 
-            Dim cx As Data.SqlClient.SqlCommand
             ' UNION merges people found on either user field into one ID each, and IDs that are
             ' null or not positive are dropped.
             cx = New SqlClient.SqlCommand("SELECT ID FROM " & _
@@ -91,7 +92,6 @@ Public Class FrmPrehledPokladen
                         " SELECT ID_Uzivatel_2 as ID FROM DOKLADY_PrijmoveDoklady with (nolock) where Year(Datum)=" & AxFindBar1.UCTRok & _
                         " GROUP BY Year(Datum),ID_Uzivatel_2 ) DTBL" & _
                             " where isnull(ID,0)>0 GROUP BY ID ", NETCore.Database.Connection)
-            Dim rv As SqlClient.SqlDataReader
             rv = cx.ExecuteReader()
             While rv.Read
                 Dim dr As DataRow = GT.NewRow
@@ -111,6 +111,8 @@ Public Class FrmPrehledPokladen
             NETCore.Database.Close(rv, cx)
             Grd.DataSource = GT
         Catch ex As Exception
+            If rv IsNot Nothing AndAlso Not rv.IsClosed Then rv.Close()
+            If cx IsNot Nothing Then cx.Dispose()
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
 
@@ -131,7 +133,7 @@ Public Class FrmPrehledPokladen
         '---prijem penez
 
         cx = New SqlClient.SqlCommand("SELECT SUM(isnull(Castka,0.0)) as Castka from DOKLADY_PrijmoveDoklady with (nolock) WHERE Year(Datum)=" & AxFindBar1.UCTRok & _
-                        " and ID_Druh=1 and ID_Uzivatel=" & IDUzivatel & " AND ID_Mena=" & IDMena, NETCore.Database.Connection)
+                        " and ID_Druh=1 and ID_Uzivatel=" & IDUzivatel & " AND isnull(ID_Mena,-1)=" & IDMena, NETCore.Database.Connection)
         Dim rv As SqlClient.SqlDataReader
 
         rv = cx.ExecuteReader()
@@ -145,7 +147,7 @@ Public Class FrmPrehledPokladen
 
         '---vydej penez
         cx = New SqlClient.SqlCommand("SELECT SUM(isnull(Castka,0.0)) as Castka from DOKLADY_PrijmoveDoklady with (nolock) WHERE Year(Datum)=" & AxFindBar1.UCTRok & _
-                        " and ID_Druh=2 and ID_Uzivatel=" & IDUzivatel & " AND ID_Mena=" & IDMena, NETCore.Database.Connection)
+                        " and ID_Druh=2 and ID_Uzivatel=" & IDUzivatel & " AND isnull(ID_Mena,-1)=" & IDMena, NETCore.Database.Connection)
         rv = cx.ExecuteReader()
         Dim VydejPenez As Double
         If rv.Read() Then
@@ -157,7 +159,7 @@ Public Class FrmPrehledPokladen
 
         '---vyuctovani---fakt. do Pokladny
         cx = New SqlClient.SqlCommand("SELECT SUM(isnull(Castka,0.0)) as Castka from DOKLADY_PrijmoveDoklady with (nolock) WHERE Year(Datum)=" & AxFindBar1.UCTRok & _
-                        " and ID_Druh=4 AND Podepsano=1 and ID_Uzivatel=" & IDUzivatel & " AND ID_Mena=" & IDMena, NETCore.Database.Connection)
+                        " and ID_Druh=4 AND Podepsano=1 and ID_Uzivatel=" & IDUzivatel & " AND isnull(ID_Mena,-1)=" & IDMena, NETCore.Database.Connection)
 
         rv = cx.ExecuteReader()
         Dim VyuctovaniVydej As Double
@@ -170,7 +172,7 @@ Public Class FrmPrehledPokladen
 
         '---vyuctovani---fakt. od Zaměstnance
         cx = New SqlClient.SqlCommand("SELECT SUM(isnull(Castka,0.0)) as Castka from DOKLADY_PrijmoveDoklady with (nolock) WHERE Year(Datum)=" & AxFindBar1.UCTRok & _
-                        " and ID_Druh=4 AND Podepsano=1 and ID_Uzivatel_2=" & IDUzivatel & " AND ID_Mena=" & IDMena, NETCore.Database.Connection)
+                        " and ID_Druh=4 AND Podepsano=1 and ID_Uzivatel_2=" & IDUzivatel & " AND isnull(ID_Mena,-1)=" & IDMena, NETCore.Database.Connection)
 
         rv = cx.ExecuteReader()
         Dim VyuctovaniPrijem As Double
@@ -183,7 +185,7 @@ Public Class FrmPrehledPokladen
 
         '---odvody
         cx = New SqlClient.SqlCommand("SELECT SUM(isnull(Castka,0.0)) as Castka from DOKLADY_PrijmoveDoklady with (nolock) WHERE Year(Datum)=" & AxFindBar1.UCTRok & _
-                        " and ID_Druh=9 and ID_Uzivatel=" & IDUzivatel & " AND ID_Mena=" & IDMena, NETCore.Database.Connection)
+                        " and ID_Druh=9 and ID_Uzivatel=" & IDUzivatel & " AND isnull(ID_Mena,-1)=" & IDMena, NETCore.Database.Connection)
         rv = cx.ExecuteReader()
         Dim OdvodPenez As Double
         If rv.Read() Then
