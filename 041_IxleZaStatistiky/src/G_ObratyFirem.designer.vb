@@ -346,7 +346,7 @@ Partial Class G_ObratyFirem
         '
         Me.nm_Tyden3.Dock = System.Windows.Forms.DockStyle.Left
         Me.nm_Tyden3.Location = New System.Drawing.Point(352, 0)
-        Me.nm_Tyden3.MaxValue = 56
+        Me.nm_Tyden3.MaxValue = 54
         Me.nm_Tyden3.MinValue = 1
         Me.nm_Tyden3.Name = "nm_Tyden3"
         Me.nm_Tyden3.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
@@ -459,7 +459,7 @@ Partial Class G_ObratyFirem
         '
         Me.nm_Mesic4.Dock = System.Windows.Forms.DockStyle.Left
         Me.nm_Mesic4.Location = New System.Drawing.Point(352, 0)
-        Me.nm_Mesic4.MaxValue = 120
+        Me.nm_Mesic4.MaxValue = 12
         Me.nm_Mesic4.MinValue = 1
         Me.nm_Mesic4.Name = "nm_Mesic4"
         Me.nm_Mesic4.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)

@@ -14,7 +14,7 @@ Public Class G_ObratyFirem
     End Sub
 
     Private Sub BtnStart3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStart3.Click
-        ' The week editor allows 1 to 56 and the years 1950 to 2050. The handler never compares
+        ' The week editor allows 1 to 54 and the years 1950 to 2050. The handler never compares
         ' the from and to years, so the range reaches the chart as entered.
         Synaptic_Grafy3.gr_Obraty_Kraje_TydnyVLetech(nm_Tyden3.Value, nm_RokOd3.Value, nm_RokDo3.Value)
         Synaptic_Grafy3.DataBind()
