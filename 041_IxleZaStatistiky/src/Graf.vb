@@ -153,10 +153,10 @@ Public Class Graf
                             ' this GT row keeps an empty label.
                             newRow("Sloupec_NazvuRadku") = Grd.DisplayLayout.Bands(0).Columns(Sloupce_Hodnot.Item(j)).Header.Caption
                             runValue = Grd.Rows(i).Cells(Sloupec_Radky).Value & "_" & Grd.Rows(i).Cells("ID").Value
-                            ' Appending "" turns an empty cell into text before Val. Val reads
-                            ' only a leading number, with "." as the decimal separator, so blank
-                            ' or non-numeric cells become 0.
-                            newRow(runValue) = Val(Grd.Rows(i).Cells(Sloupce_Hodnot.Item(j)).Value & "")
+                            ' The cell is turned into invariant-culture text before Val, so an
+                            ' empty cell gives "". Val reads only a leading number, with "." as
+                            ' the decimal separator, so blank or non-numeric cells become 0.
+                            newRow(runValue) = Val(Convert.ToString(Grd.Rows(i).Cells(Sloupce_Hodnot.Item(j)).Value, System.Globalization.CultureInfo.InvariantCulture))
                         Next
                         GT.Rows.Add(newRow)
                     Next
@@ -170,7 +170,7 @@ Public Class Graf
                             If Grd.Rows(i).IsFilteredOut = False Then
                                 newRow("Sloupec_NazvuRadku") = Grd.DisplayLayout.Bands(0).Columns(Sloupce_Hodnot.Item(j)).Header.Caption
                                 runValue = Grd.Rows(i).Cells(Sloupec_Radky).Value & "_" & Grd.Rows(i).Cells("ID").Value
-                                newRow(runValue) = Val(Grd.Rows(i).Cells(Sloupce_Hodnot.Item(j)).Value & "")
+                                newRow(runValue) = Val(Convert.ToString(Grd.Rows(i).Cells(Sloupce_Hodnot.Item(j)).Value, System.Globalization.CultureInfo.InvariantCulture))
                             End If
                         Next
                         GT.Rows.Add(newRow)
@@ -184,7 +184,7 @@ Public Class Graf
                         For i As Integer = 0 To Grd.Selected.Rows.Count - 1
                             newRow("Sloupec_NazvuRadku") = Grd.DisplayLayout.Bands(0).Columns(Sloupce_Hodnot.Item(j)).Header.Caption
                             runValue = Grd.Selected.Rows(i).Cells(Sloupec_Radky).Value & "_" & Grd.Selected.Rows(i).Cells("ID").Value
-                            newRow(runValue) = Val(Grd.Selected.Rows(i).Cells(Sloupce_Hodnot.Item(j)).Value & "")
+                            newRow(runValue) = Val(Convert.ToString(Grd.Selected.Rows(i).Cells(Sloupce_Hodnot.Item(j)).Value, System.Globalization.CultureInfo.InvariantCulture))
                         Next
                         GT.Rows.Add(newRow)
                     Next
@@ -305,9 +305,9 @@ Public Class Graf
             ' These Value assignments reach the degree labels through ValueChanged. The chart is
             ' written only from the Scroll handlers. Rotation bars run 0 to 180, zoom 1 to 250 and
             ' alpha 1 to 249.
-            SB1.Value = UC.Transform3D.XRotation
-            SB2.Value = UC.Transform3D.YRotation
-            SB3.Value = UC.Transform3D.ZRotation
+            SB1.Value = Math.Min(SB1.Maximum, CInt(UC.Transform3D.XRotation))
+            SB2.Value = Math.Min(SB2.Maximum, CInt(UC.Transform3D.YRotation))
+            SB3.Value = Math.Min(SB3.Maximum, CInt(UC.Transform3D.ZRotation))
 
             USAlpha.Value = UC.ColorModel.AlphaLevel
             USZoom.Value = UC.Transform3D.Scale
@@ -466,11 +466,12 @@ Public Class Graf
     End Sub
 
     ''' <summary>
-    ''' Only starts the timer. Nothing in this class stops it, and with every axis box cleared a
-    ''' tick changes nothing.
+    ''' Only starts the timer. It is stopped only when the control is disposed, and with every
+    ''' axis box cleared a tick changes nothing.
     ''' </summary>
     Private Sub SetAutoRotation()
         If t.Enabled = False Then
+            t.SynchronizingObject = Me
             t.Enabled = True
         End If
     End Sub
@@ -479,6 +480,11 @@ Public Class Graf
     ''' Fires every 100 ms. At 2 degrees per tick, a full turn takes 180 ticks, about 18 seconds.
     ''' </summary>
     Private WithEvents t As New System.Timers.Timer(100)
+
+    Private Sub Graf_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        t.Stop()
+        t.Dispose()
+    End Sub
 
     Private Sub t_Elapsed(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs) Handles t.Elapsed
 
