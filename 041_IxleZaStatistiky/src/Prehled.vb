@@ -365,14 +365,14 @@ Public Class Prehled
                     AddTab(New StatstikySestavy.special_Objednavky_PL(), StatstikySestavy.special_Objednavky_PL.sNAME, Key)
                     Exit Select
                 Case "106"
-                    If Not Core.NETCore.Users.AdvancedAccess.AdvancedAccessManager.HaveAccess(StatstikySestavy.sklad_Vydane_JineObdobi.sGUID(Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej), Core.NETCore.Users.AdvancedAccess.AdvancedAccessManager.AdvancedAccessTypes.AdvancedAccessView, StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Prijem), StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Prijem)) Then Exit Sub
-                    ' Report 106 opens the Prijem variant of the shared control, and 107 below
-                    ' opens the Vydej variant. The tab caption comes from the same variant.
-                    AddTab(New StatstikySestavy.sklad_Vydane_JineObdobi(Core.NETCore.Warehouse.Enums.DruhPohybu.Prijem), StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Prijem), Key)
+                    If Not Core.NETCore.Users.AdvancedAccess.AdvancedAccessManager.HaveAccess(StatstikySestavy.sklad_Vydane_JineObdobi.sGUID(Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej), Core.NETCore.Users.AdvancedAccess.AdvancedAccessManager.AdvancedAccessTypes.AdvancedAccessView, StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej), StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej)) Then Exit Sub
+                    ' Report 106 opens the Vydej variant of the shared control, and 107 below
+                    ' opens the Prijem variant. The tab caption comes from the same variant.
+                    AddTab(New StatstikySestavy.sklad_Vydane_JineObdobi(Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej), StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej), Key)
                     Exit Select
                 Case "107"
-                    If Not Core.NETCore.Users.AdvancedAccess.AdvancedAccessManager.HaveAccess(StatstikySestavy.sklad_Vydane_JineObdobi.sGUID(Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej), Core.NETCore.Users.AdvancedAccess.AdvancedAccessManager.AdvancedAccessTypes.AdvancedAccessView, StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej), StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej)) Then Exit Sub
-                    AddTab(New StatstikySestavy.sklad_Vydane_JineObdobi(Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej), StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Vydej), Key)
+                    If Not Core.NETCore.Users.AdvancedAccess.AdvancedAccessManager.HaveAccess(StatstikySestavy.sklad_Vydane_JineObdobi.sGUID(Core.NETCore.Warehouse.Enums.DruhPohybu.Prijem), Core.NETCore.Users.AdvancedAccess.AdvancedAccessManager.AdvancedAccessTypes.AdvancedAccessView, StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Prijem), StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Prijem)) Then Exit Sub
+                    AddTab(New StatstikySestavy.sklad_Vydane_JineObdobi(Core.NETCore.Warehouse.Enums.DruhPohybu.Prijem), StatstikySestavy.sklad_Vydane_JineObdobi.sNAME(Core.NETCore.Warehouse.Enums.DruhPohybu.Prijem), Key)
             End Select
         Catch ex As Exception
             ' Errors from the access check or from constructing the report control go to the
