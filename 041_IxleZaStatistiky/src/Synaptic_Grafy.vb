@@ -21,7 +21,7 @@ Public Class Synaptic_Grafy
     ''' </summary>
     Public Sub DataBind()
         Try
-            UC.ChartType = CType(CboChartType.SelectedItem.DataValue, Infragistics.UltraChart.Shared.Styles.ChartType)
+            If CboChartType.SelectedItem IsNot Nothing Then UC.ChartType = CType(CboChartType.SelectedItem.DataValue, Infragistics.UltraChart.Shared.Styles.ChartType)
             ' Legend entries come from GT rows, which are the Radek values.
             UC.Legend.DataAssociation = Infragistics.UltraChart.Shared.Styles.ChartTypeData.RowData
             UC.Legend.Location = Infragistics.UltraChart.Shared.Styles.LegendLocation.Top
@@ -177,7 +177,7 @@ Public Class Synaptic_Grafy
                                "                     FROM (SELECT " & _
                                "                         " & Radek & "," & Sloupec & ", Obrat " & _
                                " FROM           statist_GRAPH_PrehledObratuFirem_Trend " & _
-                               " WHERE          Obrat <>0 ) DTBL " & _
+                               " WHERE          Obrat >0 ) DTBL " & _
                                " GROUP BY " & Radek & "," & Sloupec & _
                                "  ORDER BY   " & Sloupec & " asc "
             Dim Da As New SqlClient.SqlDataAdapter(strSQL, NETCORE.Database.Connection)
@@ -304,6 +304,10 @@ Public Class Synaptic_Grafy
     Private Sub GenerateChartData(ByVal iRadek As String, ByVal iSloupec As String, ByVal iHodnota As String)
         GT = Nothing
         GT = New DataTable("Data")
+        Data = New Collection
+        Radky = New Collection
+        Sloupce = New Collection
+        LstColumns.Items.Clear()
         Dim Radek As String = iRadek
         Dim Sloupec As String = iSloupec
         Dim PK As New DataColumn(Radek, Type.GetType("System.String"))
@@ -468,18 +472,15 @@ Public Class Synaptic_Grafy
     ''' <summary>
     ''' Stores one calendar year in GRAFY_TempDate, from 1 January at 00:00:01 to 31 December at
     ''' 23:59:59. Every loader calls this first, before the summary view is queried. A failed update
-    ''' is swallowed, and the query then runs with whatever range is already stored.
+    ''' is passed on to the calling loader, and no query runs.
     ''' </summary>
     Private Sub UpdateDate(ByVal Rok As Integer)
         pn_Progress.Visible = True
         LblProgress.Text = "Spouštění dotazu..."
         Application.DoEvents()
-        Try
-            Dim Com As New SqlClient.SqlCommand("UPDATE GRAFY_TempDate SET DatumOd=" & NETCORE.Database.cSQLDat(Format(DateSerial(Rok, 1, 1), "dd.MM.yyyy 00:00:01")) & ", DatumDo=" & NETCORE.Database.cSQLDat(Format(DateSerial(Rok, 12, 31), "dd.MM.yyyy 23:59:59")) & " ", NETCORE.Database.Connection)
-            Com.ExecuteNonQuery()
-            NETCORE.Database.Close(Com)
-        Catch
-        End Try
+        Dim Com As New SqlClient.SqlCommand("UPDATE GRAFY_TempDate SET DatumOd=" & NETCORE.Database.cSQLDat(Format(DateSerial(Rok, 1, 1), "dd.MM.yyyy 00:00:01")) & ", DatumDo=" & NETCORE.Database.cSQLDat(Format(DateSerial(Rok, 12, 31), "dd.MM.yyyy 23:59:59")) & " ", NETCORE.Database.Connection)
+        Com.ExecuteNonQuery()
+        NETCORE.Database.Close(Com)
     End Sub
     ''' <summary>
     ''' Same as the single-year form, but the range runs from 1 January of RokStart to 31 December
@@ -489,12 +490,9 @@ Public Class Synaptic_Grafy
         pn_Progress.Visible = True
         LblProgress.Text = "Spouštění dotazu..."
         Application.DoEvents()
-        Try
-            Dim Com As New SqlClient.SqlCommand("UPDATE GRAFY_TempDate SET DatumOd=" & NETCORE.Database.cSQLDat(Format(DateSerial(RokStart, 1, 1), "dd.MM.yyyy 00:00:01")) & ", DatumDo=" & NETCORE.Database.cSQLDat(Format(DateSerial(RokEnd, 12, 31), "dd.MM.yyyy 23:59:59")) & " ", NETCORE.Database.Connection)
-            Com.ExecuteNonQuery()
-            NETCORE.Database.Close(Com)
-        Catch
-        End Try
+        Dim Com As New SqlClient.SqlCommand("UPDATE GRAFY_TempDate SET DatumOd=" & NETCORE.Database.cSQLDat(Format(DateSerial(RokStart, 1, 1), "dd.MM.yyyy 00:00:01")) & ", DatumDo=" & NETCORE.Database.cSQLDat(Format(DateSerial(RokEnd, 12, 31), "dd.MM.yyyy 23:59:59")) & " ", NETCORE.Database.Connection)
+        Com.ExecuteNonQuery()
+        NETCORE.Database.Close(Com)
     End Sub
 
     ''' <summary>
@@ -505,12 +503,9 @@ Public Class Synaptic_Grafy
         pn_Progress.Visible = True
         LblProgress.Text = "Spouštění dotazu..."
         Application.DoEvents()
-        Try
-            Dim Com As New SqlClient.SqlCommand("UPDATE GRAFY_TempDate SET DatumOd=" & NETCORE.Database.cSQLDat(Format(DateStart, "dd.MM.yyyy 00:00:01")) & ", DatumDo=" & NETCORE.Database.cSQLDat(Format(DateEnd, "dd.MM.yyyy 23:59:59")) & " ", NETCORE.Database.Connection)
-            Com.ExecuteNonQuery()
-            NETCORE.Database.Close(Com)
-        Catch
-        End Try
+        Dim Com As New SqlClient.SqlCommand("UPDATE GRAFY_TempDate SET DatumOd=" & NETCORE.Database.cSQLDat(Format(DateStart, "dd.MM.yyyy 00:00:01")) & ", DatumDo=" & NETCORE.Database.cSQLDat(Format(DateEnd, "dd.MM.yyyy 23:59:59")) & " ", NETCORE.Database.Connection)
+        Com.ExecuteNonQuery()
+        NETCORE.Database.Close(Com)
     End Sub
 
     Private Sub Synaptic_Graph_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
