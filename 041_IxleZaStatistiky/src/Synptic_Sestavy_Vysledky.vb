@@ -8,9 +8,9 @@ Public Class Synptic_Sestavy_Vysledky
     Public Sub Nacist()
 
         For i As Integer = 0 To Me.i_Layout.DisplayLayout.Bands(0).Summaries.Count - 1
-            Dim lst As ListViewItem = LstPole.Items.Add(Me.i_Layout.DisplayLayout.Bands(0).Columns(i).Header.Caption)
+            Dim lst As ListViewItem = LstPole.Items.Add(Me.i_Layout.DisplayLayout.Bands(0).Summaries(i).SourceColumn.Header.Caption)
             ' Each row keeps its grid column key, so it can be traced back to that column.
-            lst.Tag = Me.i_Layout.DisplayLayout.Bands(0).Columns(i).Key
+            lst.Tag = Me.i_Layout.DisplayLayout.Bands(0).Summaries(i).SourceColumn.Key
             lst.SubItems.Add("1")
         Next
 
