@@ -120,6 +120,7 @@ Public Class TestLayout
 
             Dim NewIdCom As SqlCommand = New SqlCommand("SELECT * from SESTAVY where ID=" & i_ID_Sestava, Database.Connection)
             Dim NewDadaReader As SqlDataReader = NewIdCom.ExecuteReader
+            Try
 
             If NewDadaReader.Read Then
                 ' Cols_Index holds "Key=Position" pairs separated by ";", e.g. "Nazev=0;Cena=1".
@@ -130,7 +131,9 @@ Public Class TestLayout
                 Next
             End If
 
-            Database.Close(NewDadaReader, NewIdCom)
+            Finally
+                Database.Close(NewDadaReader, NewIdCom)
+            End Try
 
         Catch ex As Exception
             '
@@ -144,6 +147,7 @@ Public Class TestLayout
         Try
             Dim NewIdCom As SqlCommand = New SqlCommand("SELECT Cols_Visible from SESTAVY where ID=" & i_ID_Sestava, Database.Connection)
             Dim NewDadaReader As SqlDataReader = NewIdCom.ExecuteReader
+            Try
             If NewDadaReader.Read Then
                 ' Cols_Visible holds "Key=1;Key=0" pairs. 1 shows the column and any other value
                 ' hides it. Columns not listed keep their current state.
@@ -160,7 +164,9 @@ Public Class TestLayout
                     End If
                 Next
             End If
-            Core.NetCore.Database.Close(NewDadaReader, NewIdCom)
+            Finally
+                Core.NetCore.Database.Close(NewDadaReader, NewIdCom)
+            End Try
         Catch ex As Exception
         End Try
     End Sub
