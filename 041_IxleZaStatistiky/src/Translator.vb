@@ -85,7 +85,7 @@ Public Class Translator
                 Case 23 : Dim arr() As String = {"Celkem :", "Razem:", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
                 Case 24 : Dim arr() As String = {"Datum", "Data", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
                 Case 25 : Dim arr() As String = {"příjmu", "przyjęcia:", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
-                Case 26 : Dim arr() As String = {"Číslo", "Data", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
+                Case 26 : Dim arr() As String = {"Číslo", "Numer", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
                 Case 27 : Dim arr() As String = {"výdejky", "wydania", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
                 Case 28 : Dim arr() As String = {"Datum", "Data", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
                 Case 29 : Dim arr() As String = {"zavedení dokladu", "rejestracji dokumentu", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
@@ -436,8 +436,8 @@ Public Class Translator
                 Case 369 : Dim arr() As String = {"Váha zboží celkem + Obal", "", "", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
                 ' vbCrLf puts a line break inside the value, so the caption spans two lines
                 ' wherever the control shows multi-line text.
-                Case 370 : Dim arr() As String = {"Produktová" & vbCrLf & "podskupina", "Grupa" & vbCrLf & "produktowa", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
-                Case 371 : Dim arr() As String = {"Produktová" & vbCrLf & "skupina", "Podgrupa" & vbCrLf & "produktowa", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
+                Case 370 : Dim arr() As String = {"Produktová" & vbCrLf & "podskupina", "Podgrupa" & vbCrLf & "produktowa", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
+                Case 371 : Dim arr() As String = {"Produktová" & vbCrLf & "skupina", "Grupa" & vbCrLf & "produktowa", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
                 Case 372 : Dim arr() As String = {"Identifikátor 1", "Identifikátor 1", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
                 Case 373 : Dim arr() As String = {"Identifikátor 2", "Identifikátor 2", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
                 Case 374 : Dim arr() As String = {"Identifikátor 3", "Identifikátor 3", "", "", "", "", ""} : Return arr(IxleZa.Controls.TSaver.ActiveLanguage)
