@@ -28,12 +28,12 @@ Public Class ctlStockItemPriceHistoryChart
 
         'Načti
         If (iIDProdukt = -1) Then
+            Loaded = False
             IChartProgress1.ShowNoData()
             Exit Sub
         End If
         Nacist()
-        ' Loaded is set only after a real load. An ID of -1 returns early and leaves the flag
-        ' unchanged.
+        ' Loaded is set only after a real load. An ID of -1 clears the flag and returns early.
         Loaded = True
     End Sub
 
@@ -52,6 +52,7 @@ Public Class ctlStockItemPriceHistoryChart
 
         'Načti
         If (IDSkladKarta = -1) Then
+            Loaded = False
             IChartProgress1.ShowNoData()
             Exit Sub
         End If
