@@ -47,7 +47,7 @@ Public Class dodavatele_Nakupy
                 " @to DATETIME " & _
                 " SET @from = '" & Format(Me.IxlezaCaption1.DateFrom, "dd.MM.yyyy") & " 00:00:00' " & _
                 " SET @to = '" & Format(Me.IxlezaCaption1.DateTo, "dd.MM.yyyy") & " 23:59:59' " & _
-                " DECLARE @prodane_table TABLE(id_level1 INT,id_sklad INT,pocet_prodanych INT) " & _
+                " DECLARE @prodane_table TABLE(id_level1 INT,id_sklad INT,pocet_prodanych FLOAT) " & _
             " INSERT INTO @prodane_table " & _
             " SELECT " & _
             "		spl1.ID, " & _
@@ -464,9 +464,8 @@ Public Class dodavatele_Nakupy
     End Sub
 
     ''' <summary>
-    ''' Enables each link button whose target ID in the first selected row is above zero. While a
-    ''' row is selected, buttons are only switched on. They are switched off only when nothing is
-    ''' selected.
+    ''' Enables each link button whose target ID in the first selected row is above zero and
+    ''' disables the others. When nothing is selected, all of them are switched off.
     ''' </summary>
     Private Sub SetTlacitka()
         ' Any error, e.g. a missing column before the first load, leaves the buttons as they are.
@@ -479,24 +478,32 @@ Public Class dodavatele_Nakupy
                 If Val(Me.Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
 
                     Me.UltraToolbarsManager1.Tools.Item("Open_AK").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools.Item("Open_AK").SharedProps.Enabled = False
 
                 End If
 
                 If Val(Me.Grd.Selected.Rows(0).Cells("ID_Prijemka").Value & "") > 0 Then
 
                     Me.UltraToolbarsManager1.Tools.Item("Výdejka").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools.Item("Výdejka").SharedProps.Enabled = False
 
                 End If
 
                 If Val(Me.Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0 Then
 
                     Me.UltraToolbarsManager1.Tools.Item("Vydaný doklad").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools.Item("Vydaný doklad").SharedProps.Enabled = False
 
                 End If
 
                 If Val(Me.Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
 
                     Me.UltraToolbarsManager1.Tools.Item("Karta produktu").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools.Item("Karta produktu").SharedProps.Enabled = False
 
                 End If
 
@@ -504,18 +511,24 @@ Public Class dodavatele_Nakupy
                 If Val(Me.Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0 Then
 
                     Me.UltraToolbarsManager1.Tools.Item("Karta podproduktu").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools.Item("Karta podproduktu").SharedProps.Enabled = False
 
                 End If
 
                 If Val(Me.Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
 
                     Me.UltraToolbarsManager1.Tools.Item("Skladová karta").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools.Item("Skladová karta").SharedProps.Enabled = False
 
                 End If
 
                 If Val(Me.Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0 Then
 
                     Me.UltraToolbarsManager1.Tools.Item("Skladová podkarta").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools.Item("Skladová podkarta").SharedProps.Enabled = False
 
                 End If
 
