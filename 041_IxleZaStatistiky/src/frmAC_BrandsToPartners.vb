@@ -466,7 +466,6 @@ Public Class frmAC_BrandsToPartners
             ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod())
         Finally
 
-            lstBrands.EndUpdate()
         End Try
     End Sub
     Private Sub bg_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bg.RunWorkerCompleted
@@ -474,6 +473,7 @@ Public Class frmAC_BrandsToPartners
         Try
             Dim lvi As Infragistics.Win.UltraWinListView.UltraListViewItem
             While rd.Read()
+                If IsDBNull(rd("Vyrobce")) Then Continue While
                 lvi = New Infragistics.Win.UltraWinListView.UltraListViewItem(CStr(rd("Vyrobce")))
                 lvi.Value = rd("Vyrobce")
                 ' The tag is a fresh GUID with its dashes removed, and it becomes part of SQL
@@ -488,6 +488,7 @@ Public Class frmAC_BrandsToPartners
             ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod())
         Finally
             Core.NETCore.Database.Close(rd, cm)
+            lstBrands.EndUpdate()
             pcProgress.Visible = False
             pnBrands.Enabled = True
             pnPeriod.Enabled = True
