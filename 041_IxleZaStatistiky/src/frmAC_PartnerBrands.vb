@@ -98,6 +98,7 @@ Public Class frmAC_PartnerBrands
 
                 'velká select sekce, která dělá prodejní matici    
                 h += vbNewLine & "            BrandsList.Znacka as Znacka_Vyrobce, "
+                h += vbNewLine & "            " & CStr(AX_Zakaznik1.IDKontakt) & " as ID, "
                 ' iMo takes the year from lstRok and iYear the month from lstMesic; the outer loop
                 ' runs over years, so two years and three months give six columns in year-major
                 ' order.
