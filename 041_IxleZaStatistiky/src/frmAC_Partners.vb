@@ -652,21 +652,21 @@ Public Class frmAC_Partners
         Dim j As Integer
         For j = 0 To lstRok.CheckedItems.Count - 1 : iRok = lstRok.CheckedItems(j).Tag
             With e.Row
-                ' & "" turns a NULL cell into text, so Val gets 0 and the cell is shown as
+                ' A NULL cell converts to "", so Val gets 0 and the cell is shown as
                 ' stagnation. Only the sign of the value is used.
-                If Val(.Cells("Obrat_Suma_" & iRok).Value & "") > 0 Then
+                If Val(Convert.ToString(.Cells("Obrat_Suma_" & iRok).Value, System.Globalization.CultureInfo.InvariantCulture)) > 0 Then
                     .Cells("Obrat_Suma_" & iRok).Appearance = Grd.DisplayLayout.Appearances("UpTrend")
-                ElseIf Val(.Cells("Obrat_Suma_" & iRok).Value & "") < 0 Then
+                ElseIf Val(Convert.ToString(.Cells("Obrat_Suma_" & iRok).Value, System.Globalization.CultureInfo.InvariantCulture)) < 0 Then
                     .Cells("Obrat_Suma_" & iRok).Appearance = Grd.DisplayLayout.Appearances("DownTrend")
                 Else
                     .Cells("Obrat_Suma_" & iRok).Appearance = Grd.DisplayLayout.Appearances("Stagnation")
                 End If
                 ' The first checked year has no Rozdil or Trend column.
                 If j > 0 Then
-                    If Val(.Cells("Obrat_Suma_Rozdil_" & iRok).Value & "") > 0 Then
+                    If Val(Convert.ToString(.Cells("Obrat_Suma_Rozdil_" & iRok).Value, System.Globalization.CultureInfo.InvariantCulture)) > 0 Then
                         .Cells("Obrat_Suma_Rozdil_" & iRok).Appearance = Grd.DisplayLayout.Appearances("UpTrend")
                         .Cells("Obrat_Suma_Rozdil_Trend_" & iRok).Appearance = Grd.DisplayLayout.Appearances("ImageUpTrend")
-                    ElseIf Val(.Cells("Obrat_Suma_Rozdil_" & iRok).Value & "") < 0 Then
+                    ElseIf Val(Convert.ToString(.Cells("Obrat_Suma_Rozdil_" & iRok).Value, System.Globalization.CultureInfo.InvariantCulture)) < 0 Then
                         .Cells("Obrat_Suma_Rozdil_" & iRok).Appearance = Grd.DisplayLayout.Appearances("DownTrend")
                         .Cells("Obrat_Suma_Rozdil_Trend_" & iRok).Appearance = Grd.DisplayLayout.Appearances("ImageDownTrend")
                     Else
