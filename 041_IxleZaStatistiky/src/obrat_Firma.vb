@@ -103,7 +103,7 @@ Public Class obrat_Firma
 
         Grd.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "Obrat", IxleZaGrid.SummaryField.SummaryFormat.Currency)
         Grd.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "Zisk", IxleZaGrid.SummaryField.SummaryFormat.Currency)
-        Grd.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "Mnozstvi", IxleZaGrid.SummaryField.SummaryFormat.Currency)
+        Grd.SummariesAdd(Infragistics.Win.UltraWinGrid.SummaryType.Sum, "Mnozstvi", IxleZaGrid.SummaryField.SummaryFormat.Number)
 
         ' This runs after the defaults above, so whatever it applies takes precedence over them.
         IxlezaCaption1.GridLayout.LoadVzhled(Grd, "OBRATY_FIRMA_5647489498")
