@@ -77,7 +77,7 @@ Public Class odberatele_Obraty
                              "           Pobocky.ID_Centraly = SYSTEM_Kontakty.ID) SEZNAM_FIREM ) SEZNAM_FIREM " & _
                              " 			                     LEFT JOIN " & _
                              "               (SELECT     DOKLADY_Prijemky.ID_Dodavatel, " & _
-                             "                           avg(CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE 100 / (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej) * (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END) as Obchodni_Marze_Procenta, " & _
+                             "                           avg(CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE 100 / NULLIF(DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej, 0) * (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END) as Obchodni_Marze_Procenta, " & _
                              "                           SUM(DOKLADY_Polozky.Cena_Celkem_PoSleve) AS Obrat " & _
                              "                   FROM       (SELECT *" & _
                              "                               FROM DOKLADY_Prijemky with(nolock)" & _
@@ -93,7 +93,7 @@ Public Class odberatele_Obraty
                              "               ) OBRATY_FIREM ON OBRATY_FIREM.ID_Dodavatel=SEZNAM_FIREM.ID " & _
                              "               LEFT JOIN" & _
                              "               (SELECT     DOKLADY_Prijemky.ID_Kontakt as ID_Dodavatel," & _
-                             "                           avg(CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE 100 / (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej) * (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END) as Obchodni_Marze_Procenta, " & _
+                             "                           avg(CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE 100 / NULLIF(DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej, 0) * (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END) as Obchodni_Marze_Procenta, " & _
                              "                           SUM(DOKLADY_Polozky.Cena_Celkem_PoSleve) AS Obrat" & _
                              "                   FROM       (SELECT * from DOKLADY with (nolock)" & _
                              "                                         WHERE   DOKLADY.Datum>='" & Format(IxlezaCaption1.DateFrom, "dd.MM.yyyy") & " 00:00:00' AND " & _
