@@ -115,7 +115,7 @@ Public Class odberatele_Obraty_Vyvoj
            "                                                                  a_Ciselnik ON SYSTEM_Kontakty.Stat = a_Ciselnik.ID) SEZNAM_FIREM) SEZNAM_FIREM_2 ON " & _
            "             OBRATY_FIREM.ID_Dodavatel = SEZNAM_FIREM_2.ID " & _
            "       WHERE      (SEZNAM_FIREM_2.Nazev_Firmy <> N'')) Vysledek LEFT OUTER JOIN " & _
-           "           std_Kontakt ON Vysledek.ID = std_Kontakt.KontaktID " & _
+           "           (SELECT DISTINCT KontaktID, ObsahKontaktu FROM std_Kontakt) std_Kontakt ON Vysledek.ID = std_Kontakt.KontaktID " & _
            "       GROUP BY Vysledek.Tyden, Vysledek.Mesic, Vysledek.Rok, Vysledek.ID, Vysledek.Nazev_Firmy, Vysledek.Adresa_Ulice, Vysledek.Adresa_PSC, " & _
            "                      Vysledek.Adresa_Mesto, Vysledek.Adresa_Okres, Vysledek.Adresa_Kraj, Vysledek.Stat, Vysledek.Stat_Skupina, Vysledek.Je_Odberatel, " & _
            "                     Vysledek.Je_Dodavatel, Vysledek.Cenova_Hladina, std_Kontakt.ObsahKontaktu "
