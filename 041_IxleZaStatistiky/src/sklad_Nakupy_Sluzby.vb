@@ -275,25 +275,35 @@ Public Class sklad_Nakupy_Sluzby
             ' positive. Tools are disabled together only when nothing is selected.
             If Grd.Selected.Rows.Count > 0 Then
                 ' Appending "" turns a DBNull cell into text so Val does not throw, and a null ID
-                ' reads as 0, which leaves the tool as it was.
+                ' reads as 0, which disables the tool.
                 If Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
                 End If
 
                 If Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("PrijatyDoklad").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("PrijatyDoklad").SharedProps.Enabled = False
                 End If
 
                 If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("KartaProduktu").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("KartaProduktu").SharedProps.Enabled = False
                 End If
 
                 If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = False
                 End If
 
                 If Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = False
                 End If
             Else
                 UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
