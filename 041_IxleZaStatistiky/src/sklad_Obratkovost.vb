@@ -635,6 +635,11 @@ Public Class sklad_Obratkovost
             ' supplier, and any later row with a different ID_Dodavatel aborts before anything is
             ' created.
             For i = 0 To Rows.Count - 1
+                If IsDBNull(Grd.Rows(Rows(i)).Cells("ID_Dodavatel").Value) Then
+                    Ixleza.Controls.UI.MsgboxTranslated("Objednávku lze vygenerovat pouze pro karty s nastaveným dodavatelem.", MsgBoxStyle.Critical, Nothing, "")
+
+                    Exit Sub
+                End If
                 If ID_Dodavatel <> -1 And ID_Dodavatel <> Grd.Rows(Rows(i)).Cells("ID_Dodavatel").Value Then
                     Ixleza.Controls.UI.MsgboxTranslated("Objednávku lze vygenerovat pouze pro karty jednoho dodavatele.", MsgBoxStyle.Critical, Nothing, "")
 
