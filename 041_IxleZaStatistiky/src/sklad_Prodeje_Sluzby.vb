@@ -90,7 +90,9 @@ Public Class sklad_Prodeje_Sluzby
                     "        Vlastnici.Uzivatel as Vlastnik, " & _
                     "       VlastniciPrijemce.Uzivatel as VlastnikPrijemce," & _
                     " 		isnull(QuantityMJ,1) as QuantityMJ, " & _
-                    "            dbo.fn_CustomerCRMFolders (DOKLADY.id_Kontakt) as Folders_Names" & _
+                    "            dbo.fn_CustomerCRMFolders (DOKLADY.id_Kontakt) as Folders_Names, " & _
+                    "            DOKLADY.ID_Kontakt, DOKLADY_Polozky.ID_Produkt, " & _
+                    "            DOKLADY_Polozky.ID_Prijemka as ID_Vydejka, NULL as ID_Podprodukt, DOKLADY_Polozky.ID_SkladKarta" & _
                     " FROM	DOKLADY_Polozky with (nolock) " & _
                     "		LEFT JOIN " & _
                     "		SKLAD_Produkty Sluzby with (nolock) ON Sluzby.ID = DOKLADY_Polozky.ID_Produkt    " & _
@@ -154,6 +156,11 @@ Public Class sklad_Prodeje_Sluzby
         e.Layout.Bands(0).Columns(0).Hidden = True
         e.Layout.Bands(0).Columns(1).Hidden = True
         e.Layout.Bands(0).Columns(2).Hidden = True
+        e.Layout.Bands(0).Columns("ID_Kontakt").Hidden = True
+        e.Layout.Bands(0).Columns("ID_Produkt").Hidden = True
+        e.Layout.Bands(0).Columns("ID_Vydejka").Hidden = True
+        e.Layout.Bands(0).Columns("ID_Podprodukt").Hidden = True
+        e.Layout.Bands(0).Columns("ID_SkladKarta").Hidden = True
 
         '...popis
         e.Layout.Bands(0).Columns("PopisPolozky").Header.Caption = "Popis položky"
