@@ -136,7 +136,8 @@ Public Class sklad_Vydane_JineObdobi
             " AND " & _
             " month(DOKLADY.Datum) = " & cboMesic.SelectedItem.DataValue & _
             " AND " & _
-            " month(DOKLADY_Prijemky.Datum) != " & cboMesic.SelectedItem.DataValue & "  "
+            " NOT (year(DOKLADY_Prijemky.Datum) = " & cboRok.SelectedItem.DataValue & _
+            " AND month(DOKLADY_Prijemky.Datum) = " & cboMesic.SelectedItem.DataValue & ")  "
 
             ' This receives the finished query text, so it must run after the whole statement is
             ' built.
