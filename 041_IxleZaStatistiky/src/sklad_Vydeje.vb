@@ -521,24 +521,38 @@ Public Class sklad_Vydeje
             If Grd.Selected.Rows.Count > 0 Then
                 If Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
                     Me.UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value & "") > 0 Then
                     Me.UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0 Then
                     Me.UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
                     Me.UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0 Then
                     Me.UltraToolbarsManager1.Tools("Karta_podproduktu").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools("Karta_podproduktu").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
                     Me.UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0 Then
                     Me.UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = True
+                Else
+                    Me.UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = False
                 End If
             Else
                 Me.UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
