@@ -91,11 +91,12 @@ Public Class special_Objednavky_PL
  " 			convert(decimal(20,0), OBJEDNAVKY_Polozky.Mnozstvi) [Ilosc_Zamowiona]," & vbCrLf & _
  " 			CASE WHEN convert(date,DOKLADY.datum) = convert(date,DOKLADY2.datum) THEN convert(decimal(20,0), isnull(DOKLADY_Polozky.Mnozstvi_Vydej, 0)) ELSE convert(decimal(20,0), 0.0) END [Ilosc_Zrealizovana]," & vbCrLf & _
  "" & vbCrLf & _
- " 			replace(convert(nvarchar(30),convert(decimal(18,2), OBJEDNAVKY_Polozky.Cena_Celkem_PoSleve)),'.',',') [Wartosc_Zamowiona]," & vbCrLf & _
- " 			CASE WHEN convert(date,DOKLADY.datum) = convert(date,DOKLADY2.datum) THEN replace(convert(nvarchar(30),convert(decimal(18,2), OBJEDNAVKY_Polozky.Cena_Celkem_PoSleve * isnull(DOKLADY_Polozky.Mnozstvi_Vydej, 0) / OBJEDNAVKY_Polozky.Mnozstvi)),'.',',') ELSE '0,00' END [Wartosc_Zrealizowana]," & vbCrLf & _
+ " 			convert(decimal(18,2), OBJEDNAVKY_Polozky.Cena_Celkem_PoSleve) [Wartosc_Zamowiona]," & vbCrLf & _
+ " 			CASE WHEN convert(date,DOKLADY.datum) = convert(date,DOKLADY2.datum) THEN convert(decimal(18,2), OBJEDNAVKY_Polozky.Cena_Celkem_PoSleve * isnull(DOKLADY_Polozky.Mnozstvi_Vydej, 0) / OBJEDNAVKY_Polozky.Mnozstvi) ELSE convert(decimal(18,2), 0) END [Wartosc_Zrealizowana]," & vbCrLf & _
  "" & vbCrLf & _
  " 			isnull(VlastnikODB.Jmeno, '') [Predstawicel_Handlowy_Platnika]," & vbCrLf & _
- " 			isnull(VlastnikPRJ.Jmeno, '') [Predstawicel_Handlowy_Odbiorca]" & vbCrLf & _
+ " 			isnull(VlastnikPRJ.Jmeno, '') [Predstawicel_Handlowy_Odbiorca]," & vbCrLf & _
+ " 			DOKLADY.ID [ID_Doklad]" & vbCrLf & _
  "" & vbCrLf & _
  " from		(select OBJEDNAVKY_Polozky.ID_Objednavka, min(DOKLADY_Polozky.ID_Doklad) ID_Doklad " & vbCrLf & _
  " 			from		OBJEDNAVKY_Polozky with (nolock) " & vbCrLf & _
@@ -124,6 +125,8 @@ Public Class special_Objednavky_PL
  " left join	(select ID, Jmeno + ' ' + Prijmeni Jmeno from UZIVATELE with (nolock)) VlastnikPRJ on VlastnikPRJ.ID = PRJ.ID_Vlastnik" & vbCrLf & _
  " left join	(select ID, Cislo from DOKLADY_Prijemky with (nolock)) DOKLADY_Prijemky on DOKLADY_Prijemky.ID = DOKLADY_Polozky.ID_Prijemka" & vbCrLf & _
  "             " & vbCrLf & _
+ " where 1 = 1 " & User.SQL_ByUserRoleFilter(True, User.RoleSectionFilter.Statistiky) & " " & vbCrLf & _
+ "             " & vbCrLf & _
  " union all     " & vbCrLf & _
  "             " & vbCrLf & _
  " select		DOKLADY.Datum [Date_Czas]," & vbCrLf & _
@@ -149,10 +152,11 @@ Public Class special_Objednavky_PL
  " 			SKLAD_CIS_Nazvy.Nazev [Nazwa_Artykulu]," & vbCrLf & _
  " 			convert(decimal(20,0), 0) [Ilosc_Zamowiona]," & vbCrLf & _
  " 			convert(decimal(20,0), DOKLADY_Polozky.Mnozstvi_Vydej) [Ilosc_Zrealizovana]," & vbCrLf & _
- " 			replace(convert(nvarchar(30),convert(decimal(18,2), 0)),'.',',') [Wartosc_Zamowiona]," & vbCrLf & _
- " 			replace(convert(nvarchar(30),convert(decimal(18,2), DOKLADY_Polozky.Cena_Celkem_PoSleve)),'.',',') [Wartosc_Zrealizowana]," & vbCrLf & _
+ " 			convert(decimal(18,2), 0) [Wartosc_Zamowiona]," & vbCrLf & _
+ " 			convert(decimal(18,2), DOKLADY_Polozky.Cena_Celkem_PoSleve) [Wartosc_Zrealizowana]," & vbCrLf & _
  " 			isnull(VlastnikODB.Jmeno, '') [Predstawicel_Handlowy_Platnika]," & vbCrLf & _
- " 			isnull(VlastnikPRJ.Jmeno, '') [Predstawicel_Handlowy_Odbiorca]" & vbCrLf & _
+ " 			isnull(VlastnikPRJ.Jmeno, '') [Predstawicel_Handlowy_Odbiorca]," & vbCrLf & _
+ " 			DOKLADY.ID [ID_Doklad]" & vbCrLf & _
  " from		DOKLADY_Polozky with (nolock) " & vbCrLf & _
  " left join	(select ID, ID_TypDokladu, ID_DruhDokladu, Cislo_Dokladu, Adresa_ODB_Nazev, Adresa_PRJ_Nazev, Datum, ID_Stredisko, ID_Sklad, ID_Kontakt, ID_Prijemce from DOKLADY with (nolock)) DOKLADY on DOKLADY.ID = DOKLADY_Polozky.ID_Doklad" & vbCrLf & _
  " left join	(select ID, ID_Parent, Kod_Zbozi from SKLAD_Produkty with (nolock)) Produkt on Produkt.ID = DOKLADY_Polozky.ID_Produkt" & vbCrLf & _
@@ -225,7 +229,7 @@ Public Class special_Objednavky_PL
         e.Layout.Bands(0).Columns("Producent").Header.Caption = "Skupina"
         e.Layout.Bands(0).Columns("Kategoria1").Header.Caption = "Podskupina"
         e.Layout.Bands(0).Columns("Kategoria2").Header.Caption = "Sortiment"
-        e.Layout.Bands(0).Columns("Nr_Zamowienia").Header.Caption = "Datum"
+        e.Layout.Bands(0).Columns("Nr_Zamowienia").Header.Caption = "Číslo objednávky"
         e.Layout.Bands(0).Columns("Status_Zamowienia_Pozycji").Header.Caption = "Stav položky" & vbCrLf & "objednávky"
         e.Layout.Bands(0).Columns("Status_Zamowienia_Aktualny").Header.Caption = "Stav objednávky" & vbCrLf & "aktuální"
         e.Layout.Bands(0).Columns("Status_Zamowienia_Po_Pierwszej_Realizacji").Header.Caption = "Stav objednávky" & vbCrLf & "po první realizaci"
