@@ -687,13 +687,13 @@ vbTab & vbTab & vbTab & vbTab & "SYSTEM_Kontakty Prijemce with (nolock) ON Prije
             If Grd.Selected.Rows.Count > 0 Then
                 ' Val(value & "") turns DBNull into an empty string and so into 0, so a row with a
                 ' NULL ID never enables its tool.
-                If Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = True
-                If Val(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value & "") > 0 Then UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = True
-                If Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0 Then UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = True
-                If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = True
-                If Val(Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0 Then UltraToolbarsManager1.Tools("Karta podproduktu").SharedProps.Enabled = True
-                If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = True
-                If Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0 Then UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = True
+                UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Karta podproduktu").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0)
             Else
                 UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
                 UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = False
