@@ -675,8 +675,9 @@ Public Class special_Prodeje_PL
 
     ''' <summary>
     ''' Val on the value concatenated with "" turns DBNull or Nothing into 0, so a row without a
-    ''' linked record does not enable that tool. Tools are switched off only when nothing is
-    ''' selected. Any exception here is ignored, leaving tool states as they were.
+    ''' linked record does not enable that tool. The partner tool follows each selected row; the
+    ''' other tools are switched off only when nothing is selected. Any exception here is ignored,
+    ''' leaving tool states as they were.
     ''' </summary>
     Private Sub SetTlacitka()
 
@@ -685,9 +686,7 @@ Public Class special_Prodeje_PL
             If Grd.Selected.Rows.Count > 0 Then
 
                 ' Karta partnera
-                If Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
-                    Me.UltraToolbarsManager1.Tools.Item("Open_AK").SharedProps.Enabled = True
-                End If
+                Me.UltraToolbarsManager1.Tools.Item("Open_AK").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0)
 
                 ' Vydejka
                 If Val(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value & "") > 0 Then
