@@ -185,8 +185,8 @@ Public Class telefony_PrehledHovoru
         ' ****************************************************************************************
         ' *******************              Nastavené vzhledu gridu            ************************
         ' ****************************************************************************************
-        ' Skrytí prvního sloupce v gridu
-        e.Layout.Bands(0).Columns.Item(0).Hidden = True
+        ' Zobrazení prvního sloupce v gridu
+        e.Layout.Bands(0).Columns.Item(0).Hidden = False
 
         ' Nastavení Header tabulky
         e.Layout.Bands(0).Columns("SmerHovoru").Header.Caption = _
