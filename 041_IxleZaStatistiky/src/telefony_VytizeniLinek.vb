@@ -20,11 +20,11 @@ Public Class telefony_VytizeniLinek
 
         TaskShow(Nothing, "Generování přehledu", "Generování přehledu", "Probíhá generování přehledu : Telefonní hovory za období od " & IxlezaCaption1.DateFrom & " do " & IxlezaCaption1.DateTo & ". Generování může trvat i několik minut v závislosti na rozsahu data.")
 
-        ' Counts rows per line and hour. datename(day) gives only the day of the month, so the
-        ' same day number in different months falls into one group. ID joins the line name and the
+        ' Counts rows per line, calendar date and hour. Den holds the full date (dd.mm.yyyy), so
+        ' days from different months fall into separate groups. ID joins the line name and the
         ' hour, padded to five characters by nchar(5).
         Dim QUERY As String = "  SELECT     NETCOM_PhoneLines.Line_Name + ' - ' + convert(nchar(5),datepart(HH,NETCOM_PhoneLines_Log.RingStart)) as ID," & _
-           "            datename(day,NETCOM_PhoneLines_Log.RingStart) as Den ," & _
+           "            convert(nvarchar(10),NETCOM_PhoneLines_Log.RingStart,104) as Den ," & _
            "            datepart(HH,NETCOM_PhoneLines_Log.RingStart) as Hodina ," & _
            "            Count(NETCOM_PhoneLines_Log.ID) as Pocet ," & _
            "            NETCOM_PhoneLines.Line_Name as Nazev" & _
@@ -33,7 +33,7 @@ Public Class telefony_VytizeniLinek
           "           JOIN " & _
           "           (SELECT * FROM NETCOM_PhoneLines WHERE Is_Controled=1)NETCOM_PhoneLines ON NETCOM_PhoneLines_Log.ID_Line = NETCOM_PhoneLines.ID " & _
           "           GROUP BY " & _
-          "           datename(day,NETCOM_PhoneLines_Log.RingStart), " & _
+          "           convert(nvarchar(10),NETCOM_PhoneLines_Log.RingStart,104), " & _
           "           datepart(HH,NETCOM_PhoneLines_Log.RingStart) , " & _
           "           NETCOM_PhoneLines.Line_Name,  " & _
           "           NETCOM_PhoneLines.Line_Name + ' - ' + convert(nchar(5),datepart(HH,NETCOM_PhoneLines_Log.RingStart)) "
