@@ -73,6 +73,10 @@ Public Class AddReseni
             End If
 
         End If
+        If iReadOnly Then
+            BtnOK.Enabled = False
+            AddReseni_Fill_Panel.Enabled = False
+        End If
 		NETCore.Database.Close(Data, Cmd)
 		' This runs after the lists are filled, so an unchecked agreement resets the loaded
 		' agreement and clears its deadline.
