@@ -199,7 +199,9 @@ Public Class FrmNastaveni
                     Core.NETCore.Exporting.DataExporter.ExportGrid(Grd)
             End Select
 
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Nacist()
         End Try
     End Sub
 
