@@ -140,7 +140,8 @@ Public Class Synaptic_Pohledavky_Dohody_Seznam
           Core.NETCore.Exporting.DataExporter.ExportGrid(Me.Grd)
 
       End Select
-    Catch
+    Catch ex As Exception
+      Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
     End Try
   End Sub
 End Class
