@@ -308,8 +308,8 @@ Public Class Synaptic_Pohledavky_Doklady
                 Grd.Selected.Rows(0).Cells("ID").Value)
 
             End If
-        Catch
-
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
 
 
