@@ -255,15 +255,14 @@ Public Class Synaptic_Pohledavky_Reseni
         Try
             If iLocked Then Ixleza.Controls.UI.MsgboxTranslated("Uzamčeno pro úpravy.", MsgBoxStyle.Information, Nothing, "") : Exit Sub
             ' Only the first selected row is opened. With no selection, Rows(0) throws and the
-            ' empty Catch ends the call with no message.
+            ' Catch reports the error through the error handler.
             Dim F As New AddReseni(CInt(Grd.Selected.Rows(0).Cells("ID").Value), iIDPohledavka, False, False)
 
             If F.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Core.NETCore.PohledavkyBaliky.BalikPohledavek.UpdateState(iIDPohledavka)
                 Call Nacist()
             End If
-        Catch
-        End Try
+        Catch ex As Exception : ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod()) : End Try
     End Sub
 
     Public Sub Delete()
