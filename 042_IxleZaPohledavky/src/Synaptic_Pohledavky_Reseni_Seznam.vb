@@ -182,7 +182,7 @@ Public Class Synaptic_Pohledavky_Reseni_Seznam
 
             End Select
         Catch ex As Exception
-
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 End Class
