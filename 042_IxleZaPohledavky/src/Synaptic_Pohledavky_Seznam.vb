@@ -61,8 +61,8 @@ Public Class Synaptic_Pohledavky_Seznam
                        "  isnull(DOKLADY_Pohledavky_Baliky.Castka_Celkova,0.0) - isnull(DOKLADY_Pohledavky_Baliky.Castka_Uhrazeno,0.0) as Castka_ZbyvaUhradit, " & _
                        " a_Ciselnik.Val_2 as Mena ," & _
                        "  CASE WHEN isnull(Castka_Uhrazeno,0.00) > 0.00 THEN CASE WHEN isnull(Castka_Uhrazeno,0.00) <> isnull(Castka_Celkova,0.00) THEN 'Částečně' ELSE 'Uhrazeno' END ELSE 'NE' END as Uhrazeno, " & _
-                       "  Akce.Nazev as PosledniAkceProvedena , " & _
-                       " AkceProvedena.Nazev as PosledniAkce , " & _
+                       "  AkceProvedena.Nazev as PosledniAkceProvedena , " & _
+                       " Akce.Nazev as PosledniAkce , " & _
                        " DOKLADY_Pohledavky_Reseni.Datum as Datum_Ukolu , " & _
                        "  DOKLADY_Pohledavky_Baliky.PocetJednani, " & _
                        "  DOKLADY_Pohledavky_Baliky.Poznamka, " & _
