@@ -25,8 +25,8 @@ Public Class Synaptic_Pohledavky_ZavazkyBaliku
 
         Try
 
-            ' The LEFT JOIN matches only on ID_Kontakt. A contact with several rows in
-            ' std_HlavniBankovniUcet yields one grid row per account for each document. The '---'
+            ' The LEFT JOIN takes only the account row with the lowest ID for each ID_Kontakt, so
+            ' each document yields one grid row. The '---'
             ' columns are placeholders that Grd_InitializeRow fills per row.
             Dim Sql As String = "SELECT     " & _
             "     dbo.std_Doklady.ID," & _
@@ -62,7 +62,8 @@ Public Class Synaptic_Pohledavky_ZavazkyBaliku
             "   '---' as Stav," & _
             "        dbo.std_Doklady.Poznamka " & _
 "FROM         dbo.std_Doklady LEFT OUTER JOIN " & _
-                     "dbo.std_HlavniBankovniUcet ON dbo.std_Doklady.ID_Kontakt = dbo.std_HlavniBankovniUcet.ID_Kontakt  "
+                     "dbo.std_HlavniBankovniUcet ON dbo.std_Doklady.ID_Kontakt = dbo.std_HlavniBankovniUcet.ID_Kontakt  " & _
+                     "AND dbo.std_HlavniBankovniUcet.ID = (SELECT MIN(U2.ID) FROM dbo.std_HlavniBankovniUcet U2 WHERE U2.ID_Kontakt = dbo.std_Doklady.ID_Kontakt) "
 
             Dim DTBLTEXTPentry As String = " WHERE  ID_Kontakt=@ID_Kontakt "
             ' Each filter wraps the query built so far as a derived table, so its WHERE can use
@@ -137,6 +138,7 @@ Public Class Synaptic_Pohledavky_ZavazkyBaliku
         ' cells.
         Me.Grd.Rows.Refresh(Infragistics.Win.UltraWinGrid.RefreshRow.FireInitializeRow)
         UserInterface.MainForm.GetNew.RaiseProgress()
+        Me.Cursor = Cursors.Default
     End Sub
 
     ''' <summary>
@@ -306,8 +308,8 @@ Public Class Synaptic_Pohledavky_ZavazkyBaliku
                 ' other value keeps the '---' from the SQL.
                 If Val(e.Row.Cells("Je_Uhrazeno").Value & "") = 0 Then
                     ' A zero or negative paid amount counts as unpaid.
-                    If Val(e.Row.Cells("Castka_Uhrazena").Value & "") > 0 Then
-                        If Val(e.Row.Cells("Castka_Uhrazena").Value & "") <> Val(e.Row.Cells("Castka_Fakturovano").Value & "") Then
+                    If Database.cSysnum(e.Row.Cells("Castka_Uhrazena").Value & "") > 0 Then
+                        If Database.cSysnum(e.Row.Cells("Castka_Uhrazena").Value & "") <> Database.cSysnum(e.Row.Cells("Castka_Fakturovano").Value & "") Then
                             e.Row.Cells("Stav").Value = "Částečně"
                         Else
                             e.Row.Cells("Stav").Value = "Uhrazeno"
