@@ -31,8 +31,7 @@ Public Class FrmDochazkaPrehledDleZamestnance
 
             Dim DS As New DataSet()
             Dim Uroven = GetUroven(mdCurrent.User.ID)
-            ' Levels are taken as numbered 1 to N with no gaps, because the upper bound is the
-            ' count of distinct ID_Level values, not their maximum.
+            ' The upper bound is the highest ID_Level value.
             For A = Uroven To GetPocetUrovni()
                 If A = Uroven Then
                     Try
@@ -59,12 +58,12 @@ Public Class FrmDochazkaPrehledDleZamestnance
                             ' Links each user to their parent on the level above, which needs
                             ' table Tbl(A-1) to exist. Any failure here is swallowed and leaves
                             ' this level unlinked, so it does not show in the grid.
-                            DS.Relations.Add("Relace" & A, DS.Tables("Tbl" & A - 1).Columns("ID"), DS.Tables("Tbl" & A).Columns("ID_Parent"))
+                            DS.Relations.Add("Relace" & A, DS.Tables("Tbl" & A - 1).Columns("ID"), DS.Tables("Tbl" & A).Columns("ID_Parent"), False)
                         Else
 
                             ' Without the archive flag, only users with an active employment row
-                            ' are listed, and users with no such row are left out.
-                            Comm = "SELECT Uzivatele.ID_Stredisko,Uzivatele.ID_Parent,Uzivatele.Expanded, Uzivatele.ID, Uzivatele.ID_Level, LTRIM(ISNULL(dbo.UZIVATELE.Titul_Pred, '') + N' ' + ISNULL(dbo.UZIVATELE.Jmeno, '') + N' ' + ISNULL(dbo.UZIVATELE.Prijmeni, '') + N' ' + ISNULL(dbo.UZIVATELE.Titul_Za, '')) as Jmeno from UZIVATELE" +
+                            ' are listed, each once, and users with no such row are left out.
+                            Comm = "SELECT DISTINCT Uzivatele.ID_Stredisko,Uzivatele.ID_Parent,Uzivatele.Expanded, Uzivatele.ID, Uzivatele.ID_Level, LTRIM(ISNULL(dbo.UZIVATELE.Titul_Pred, '') + N' ' + ISNULL(dbo.UZIVATELE.Jmeno, '') + N' ' + ISNULL(dbo.UZIVATELE.Prijmeni, '') + N' ' + ISNULL(dbo.UZIVATELE.Titul_Za, '')) as Jmeno from UZIVATELE" +
                                    " INNER JOIN PERSONALISTIKA_PracovniPomer ON UZIVATELE.ID = PERSONALISTIKA_PracovniPomer.ID_Zamestnanec" +
                                    " WHERE " +
                                    "  UZIVATELE.ID_Level =" & A & " AND PERSONALISTIKA_PracovniPomer.Aktivni = 1"
@@ -73,7 +72,7 @@ Public Class FrmDochazkaPrehledDleZamestnance
                             Database.Close(DA)
                             ' Same parent link as above; it depends on the previous level having
                             ' loaded.
-                            DS.Relations.Add("Relace" & A, DS.Tables("Tbl" & A - 1).Columns("ID"), DS.Tables("Tbl" & A).Columns("ID_Parent"))
+                            DS.Relations.Add("Relace" & A, DS.Tables("Tbl" & A - 1).Columns("ID"), DS.Tables("Tbl" & A).Columns("ID_Parent"), False)
                         End If
 
 
@@ -134,8 +133,8 @@ Public Class FrmDochazkaPrehledDleZamestnance
     Private Function GetPocetUrovni() As Integer
         'Beru a pocet levelu ve sloupcich
         Dim rs As New ADODB.Recordset, Vysledek As Integer
-        ' Counts distinct levels, and falls back to 1 when the table is empty.
-        rs.Open("SELECT count(ID_Level) as cid from (SELECT ID_Level from UZIVATELE GROUP BY ID_Level) DTBLX  ", mdCurrent.ADO, 2, 3)
+        ' The highest level.
+        rs.Open("SELECT max(ID_Level) as cid from UZIVATELE  ", mdCurrent.ADO, 2, 3)
 
         If rs.EOF = False Then
             Vysledek = CInt(Val(rs.Fields("cid").Value & ""))
