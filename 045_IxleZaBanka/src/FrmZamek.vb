@@ -102,7 +102,7 @@ Public Class FrmZamek
                     e.Cancel = True
                 End If
             Case Else
-                Me.Close()
+                e.Cancel = False
         End Select
     End Sub
 
