@@ -110,7 +110,7 @@ Public Class FrmZamekPrejimka: Inherits Ixleza.Controls.IForm
                     e.Cancel = True
                 End If
             Case Else
-                Me.Close()
+                e.Cancel = False
         End Select
 
     End Sub
