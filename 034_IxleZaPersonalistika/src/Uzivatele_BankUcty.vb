@@ -192,7 +192,8 @@ Public Class Uzivatele_BankUcty
             If Grd.Selected.Rows.Count = 1 Then
                 Edit_BankUcet()
             End If
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
