@@ -242,7 +242,6 @@ Public Class Fncs
         Dim i As Integer
         Dim pc As Integer = 0
         Dim drp As String
-        Dim ar() As String
 
         ' odpracovane hodiny v mesici
         Dim odpMes As Integer
@@ -352,19 +351,14 @@ Public Class Fncs
 
                     '' pd
                     If Not IsDBNull(rr("PracovniDobaOd")) Then
-                        ' This relies on the value's text form being the date, one space, then
-                        ' hours and minutes, e.g. "3.5.2010 7:30:00" gives "7:30".
-                        ar = Split(rr("PracovniDobaOd"), " ")
-                        ar = Split(ar(1), ":")
-                        r("pdod") = ar(0) & ":" & ar(1)
+                        ' Hours and minutes of the stored time, e.g. 3.5.2010 7:30:00 gives "7:30".
+                        r("pdod") = Format(rr("PracovniDobaOd"), "H:mm")
                     End If
 
                     '' pdo
                     If Not IsDBNull(rr("PracovniDobaDo")) Then
                         ' zobrazeni a naplneni promenne pd
-                        ar = Split(rr("PracovniDobaDo"), " ")
-                        ar = Split(ar(1), ":")
-                        r("pddo") = ar(0) & ":" & ar(1)
+                        r("pddo") = Format(rr("PracovniDobaDo"), "H:mm")
 
                         ' naplneni hodnoty pro vypocet celkove doby
                         pd = GetTimeNumber(rr("PracovniDobaDo")) - GetTimeNumber(rr("PracovniDobaOd"))
@@ -372,17 +366,13 @@ Public Class Fncs
 
                     '' prod
                     If Not IsDBNull(rr("PrestavkaOd")) Then
-                        ar = Split(rr("PrestavkaOd"), " ")
-                        ar = Split(ar(1), ":")
-                        r("prod") = ar(0) & ":" & ar(1)
+                        r("prod") = Format(rr("PrestavkaOd"), "H:mm")
                     End If
 
                     '' prdo
                     If Not IsDBNull(rr("PrestavkaDo")) Then
                         ' zobrazeni a naplneni promenne prestavky
-                        ar = Split(rr("PrestavkaDo"), " ")
-                        ar = Split(ar(1), ":")
-                        r("prdo") = ar(0) & ":" & ar(1)
+                        r("prdo") = Format(rr("PrestavkaDo"), "H:mm")
 
                         ' naplneni hodnoty pro vypocet celkove doby
                         pp = GetTimeNumber(rr("PrestavkaDo")) - GetTimeNumber(rr("PrestavkaOd"))
@@ -390,17 +380,13 @@ Public Class Fncs
 
                     '' Opusteni
                     If Not IsDBNull(rr("OpusteniOd")) Then
-                        ar = Split(rr("OpusteniOd"), " ")
-                        ar = Split(ar(1), ":")
-                        r("opod") = ar(0) & ":" & ar(1)
+                        r("opod") = Format(rr("OpusteniOd"), "H:mm")
                     End If
 
                     '' opusteni do
                     If Not IsDBNull(rr("OpusteniDo")) Then
                         ' zobrazeni a naplneni promenne opusteni
-                        ar = Split(rr("OpusteniDo"), " ")
-                        ar = Split(ar(1), ":")
-                        r("opdo") = ar(0) & ":" & ar(1)
+                        r("opdo") = Format(rr("OpusteniDo"), "H:mm")
 
                         ' naplneni hodnot pro vypocet celkove doby
                         op = GetTimeNumber(rr("OpusteniDo")) - GetTimeNumber(rr("OpusteniOd"))

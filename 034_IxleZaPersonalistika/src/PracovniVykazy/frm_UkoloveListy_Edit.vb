@@ -88,48 +88,29 @@ Public Class frm_UkoloveListy_Edit
         ' defaults.
         If FindPrace(Row("DruhPrace")) = True Then
             If IsDBNull(Row("PracovniDobaOd")) = False Then
-                Dim s() As String
-                ' Uses the text after the first space as the time and keeps only hours and
-                ' minutes. A time part of 8:30:00 is shown as 8:30.
-                s = Split(Row("PracovniDobaOd"), " ")
-                s = Split(s(1), ":")
-                tPraceOd.Text = s(0) & ":" & s(1)
+                ' Keeps only hours and minutes: a time of 8:30:00 is shown as 8:30.
+                tPraceOd.Text = Format(Row("PracovniDobaOd"), "H:mm")
             End If
 
 
             If IsDBNull(Row("PracovniDobaDo")) = False Then
-                Dim s() As String
-                s = Split(Row("PracovniDobaDo"), " ")
-                s = Split(s(1), ":")
-                tPraceDo.Text = s(0) & ":" & s(1)
+                tPraceDo.Text = Format(Row("PracovniDobaDo"), "H:mm")
             End If
 
             If IsDBNull(Row("PrestavkaOd")) = False Then
-                Dim s() As String
-                s = Split(Row("PrestavkaOd"), " ")
-                s = Split(s(1), ":")
-                tPrestavkaOd.Text = s(0) & ":" & s(1)
+                tPrestavkaOd.Text = Format(Row("PrestavkaOd"), "H:mm")
             End If
 
             If IsDBNull(Row("PrestavkaDo")) = False Then
-                Dim s() As String
-                s = Split(Row("PrestavkaDo"), " ")
-                s = Split(s(1), ":")
-                tPrestavkaDo.Text = s(0) & ":" & s(1)
+                tPrestavkaDo.Text = Format(Row("PrestavkaDo"), "H:mm")
             End If
 
             If IsDBNull(Row("OpusteniOd")) = False Then
-                Dim s() As String
-                s = Split(Row("OpusteniOd"), " ")
-                s = Split(s(1), ":")
-                tPreruseniOd.Text = s(0) & ":" & s(1)
+                tPreruseniOd.Text = Format(Row("OpusteniOd"), "H:mm")
             End If
 
             If IsDBNull(Row("OpusteniDo")) = False Then
-                Dim s() As String
-                s = Split(Row("OpusteniDo"), " ")
-                s = Split(s(1), ":")
-                tPreruseniDo.Text = s(0) & ":" & s(1)
+                tPreruseniDo.Text = Format(Row("OpusteniDo"), "H:mm")
             End If
 
             tOpusteniSpec.Text = Row("OpusteniSpec") & ""
