@@ -294,4 +294,46 @@ Public Class PersonalistikaTests
         End Using
     End Sub
 
+    ''' <summary>A night shift stored from midnight to 8:00 is listed with its times and its eight hours.</summary>
+    <Fact>
+    Public Sub DochazkaOld_AShiftFromMidnightIsListed()
+        Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
+        Dim Den = Format(New Date(Now.Year, Now.Month, 3), "yyyy-MM-dd")
+        Value("INSERT INTO PRACOVNIVYKAZY_UkoloveListy (ID_Zamestnanec, ID_PracovniPomer, Rok, Mesic, Den, Datum, DruhPrace, PracovniDobaOd, PracovniDobaDo, Locked) " &
+              "SELECT @ID, ID, " & Now.Year & ", " & Now.Month & ", 3, '" & Den & "', 1, '" & Den & " 00:00', '" & Den & " 08:00', 0 FROM PERSONALISTIKA_PracovniPomer WHERE ID_Zamestnanec=@ID", ID)
+        ' The sheet opens with no error box.
+        Assert.Empty(ErrorBoxes(Sub()
+                                    Using F As New PracovniVykazy.frm_UkoloveListy(ID, True)
+                                        F.Show()
+                                        Application.DoEvents()
+                                        Dim Den3 = Find(Of UltraGrid)(Find(Of Control)(F, "AX_UkoloveListy1"), "Grd").Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("den").Value) = 3)
+                                        Assert.Equal("0:00", Den3.Cells("pdod").Value)
+                                        Assert.Equal("8:00", Den3.Cells("odprcelkem").Value)
+                                        F.Close()
+                                    End Using
+                                End Sub))
+    End Sub
+
+    ''' <summary>A manager's work sheet offers the employee whose function is under the manager's.</summary>
+    <Fact>
+    Public Sub DochazkaOld_AManagersSheetOffersTheSubordinate()
+        Dim Vedouci = CInt(Value("INSERT INTO ORGANIZACNISTRUKTURA_Funkce (Nazev) VALUES (N'Vedoucí'); SELECT SCOPE_IDENTITY()"))
+        Dim Skladnik = CInt(Value("INSERT INTO ORGANIZACNISTRUKTURA_Funkce (ID_Parent, Nazev) VALUES (" & Vedouci & ", N'Skladník'); SELECT SCOPE_IDENTITY()"))
+        Try
+            Dim Sef = NewZamestnanec("7505052345", "Petr", "Svoboda")
+            Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
+            Value("UPDATE PERSONALISTIKA_PracovniPomer SET Funkce=" & Vedouci & " WHERE ID_Zamestnanec=@ID", Sef)
+            Value("UPDATE PERSONALISTIKA_PracovniPomer SET Funkce=" & Skladnik & " WHERE ID_Zamestnanec=@ID", ID)
+            Using F As New PracovniVykazy.frm_UkoloveListy(Sef, True)
+                F.Show()
+                Application.DoEvents()
+                Dim Uzivatel = Find(Of UltraComboEditor)(Find(Of Control)(F, "AX_UkoloveListyDatum1"), "cboUser")
+                Assert.Contains("Malá Eva", Uzivatel.Items.Cast(Of Infragistics.Win.ValueListItem).Select(Function(i) i.DisplayText))
+                F.Close()
+            End Using
+        Finally
+            Value("DELETE FROM ORGANIZACNISTRUKTURA_Funkce WHERE ID IN (" & Vedouci & ", " & Skladnik & ")")
+        End Try
+    End Sub
+
 End Class
