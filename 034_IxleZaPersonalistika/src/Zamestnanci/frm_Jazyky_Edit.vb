@@ -119,7 +119,7 @@ Public Class frm_Jazyky_Edit
 
     Private Sub btnCisLang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCisLang.Click
 
-        Dim resp As structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(17, cboLang.SelectedItem.DataValue, Me, "")
+        Dim resp As structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(17, If(cboLang.SelectedItem Is Nothing, -1, cboLang.SelectedItem.DataValue), Me, "")
 
         ' A cn_ID of -1 leaves the list and selection as they were. Otherwise the list is reloaded
         ' to pick up edits, with the returned ID passed in.
@@ -131,7 +131,7 @@ Public Class frm_Jazyky_Edit
 
     Private Sub btnCisExp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCisExp.Click
 
-        Dim resp As structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(18, cboExp.SelectedItem.DataValue, Me, "")
+        Dim resp As structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(18, If(cboExp.SelectedItem Is Nothing, -1, cboExp.SelectedItem.DataValue), Me, "")
 
         If resp.cn_ID <> -1 Then
             Core.NETCore.Ciselniky.Ciselnik.FillList(18, cboExp, 1, resp.cn_ID)

@@ -108,7 +108,7 @@ Public Class frm_Skoleni_Edit
     Private Sub btnCisDruh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCisDruh.Click
         ' 11007 is the exam code list and 11008 the training list, chosen by the radio button just
         ' as in the CheckedChanged handlers.
-        Dim iskd As Core.CoreOld.structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(IIf(Me.rbZkouska.Checked, 11007, 11008), Me.cboTyp.SelectedItem.DataValue, Me, "")
+        Dim iskd As Core.CoreOld.structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(IIf(Me.rbZkouska.Checked, 11007, 11008), If(Me.cboTyp.SelectedItem Is Nothing, -1, Me.cboTyp.SelectedItem.DataValue), Me, "")
         ' A cn_ID of -1 means nothing was picked. Otherwise the list is reloaded so edits made in
         ' the code list appear, with the picked entry selected.
         If iskd.cn_ID <> -1 Then
