@@ -66,6 +66,11 @@ Public Class frm_Vzdelani_Edit
             Exit Sub
         End If
 
+        If cboState.SelectedItem Is Nothing OrElse cboType.SelectedItem Is Nothing Then
+            Ixleza.Controls.UI.MsgboxTranslated("Nebyl vybrán stav nebo druh vzdělání. ", MsgBoxStyle.Information, "Vzdělání", "")
+            Exit Sub
+        End If
+
         ' Val5 is never written here. ID_Seznam is always set to 12 on save.
         Dim da As New SqlDataAdapter(
             "UPDATE UZIVATELE_Seznamy SET " &
@@ -92,7 +97,7 @@ Public Class frm_Vzdelani_Edit
     End Sub
 
     Private Sub btnCisStav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCisStav.Click
-        Dim result As CoreOld.structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(11003, CInt(cboState.SelectedItem.DataValue), Me, "")
+        Dim result As CoreOld.structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(11003, If(cboState.SelectedItem Is Nothing, 0, CInt(cboState.SelectedItem.DataValue)), Me, "")
         ' A cn_ID of -1 means nothing was picked, so the current selection stays.
         If result.cn_ID <> -1 Then
             NETCore.Ciselniky.Ciselnik.FillList(11003, cboState, 1, result.cn_ID, False, " ", CoreOld.enums_CntrSortType.None, CoreOld.enums_CntrSortOrder.Ascending)
@@ -100,7 +105,7 @@ Public Class frm_Vzdelani_Edit
     End Sub
 
     Private Sub btnCisDruh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCisDruh.Click
-        Dim result As CoreOld.structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(35, CInt(cboType.SelectedItem.DataValue), Me, "")
+        Dim result As CoreOld.structure_CntrResponse = Core.Ciselniky.Ciselnik.GetCiselnik(35, If(cboType.SelectedItem Is Nothing, 0, CInt(cboType.SelectedItem.DataValue)), Me, "")
         ' A cn_ID of -1 means nothing was picked, so the current selection stays.
         If result.cn_ID <> -1 Then
             NETCore.Ciselniky.Ciselnik.FillList(35, cboType, 1, result.cn_ID, False, " ", CoreOld.enums_CntrSortType.None, CoreOld.enums_CntrSortOrder.Ascending)
