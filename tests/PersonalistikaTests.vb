@@ -135,6 +135,20 @@ Public Class PersonalistikaTests
     End Sub
 
     <Fact>
+    Public Sub Zamestnanci_DecliningToActivateAnArchivedCardLeavesNoRow()
+        Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
+        Value("UPDATE UZIVATELE SET Je_Zamestnanec_Aktivni=0 WHERE ID=@ID", ID)
+        Dim Pocet = CInt(Value("SELECT count(*) FROM UZIVATELE"))
+        Using F As New frmZamestnanci
+            F.Show()
+            Application.DoEvents()
+            ' The question whether to activate the archived card is answered No.
+            Assert.Equal(1, AnswerDialogs(Sub() ClickTool(F, "Nový"), "6006063456", "Eva", "Malá"))
+        End Using
+        Assert.Equal(Pocet, CInt(Value("SELECT count(*) FROM UZIVATELE")))
+    End Sub
+
+    <Fact>
     Public Sub Zamestnanci_AnArchivedCardLeavesTheContactsOverview()
         Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
         Using Karta As New Zamestnanci.frmZamestnanec(ID, False)
@@ -174,6 +188,26 @@ Public Class PersonalistikaTests
                         End Sub)
             End Using
             Assert.Equal(25000.0, CDbl(Value("SELECT ZakladniPlat FROM PERSONALISTIKA_PracovniPomer WHERE ID_Zamestnanec=@ID AND PlatovaTrida=" & Trida & " AND Druh=0 AND ID_MzdovaSkupina=-1", ID)))
+        Finally
+            Value("DELETE FROM a_Ciselnik WHERE ID=@ID", Trida)
+        End Try
+    End Sub
+
+    ''' <summary>An employment opened and saved with OK keeps its job description and its probation (3).</summary>
+    <Fact>
+    Public Sub Zamestnanci_AnEmploymentSavedAgainKeepsItsDescriptionAndProbation()
+        Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
+        Dim Pomer = CInt(Value("SELECT ID FROM PERSONALISTIKA_PracovniPomer WHERE ID_Zamestnanec=@ID", ID))
+        Dim Trida = CInt(Value("INSERT INTO a_Ciselnik (CiselnikID, Val_1) VALUES (34005, N'T5'); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("UPDATE PERSONALISTIKA_PracovniPomer SET PlatovaTrida=" & Trida & ", ZakladniPlat=25000, DelkaUvazku=40, ZkusebniDoba=N'3', Napln=N'Vedení skladu' WHERE ID=@ID", Pomer)
+            Using F As New frmPracovniPomer(Pomer, ID, False)
+                F.Show()
+                Application.DoEvents()
+                Klik(Find(Of Control)(F, "BtnOK"))
+            End Using
+            Assert.Equal("Vedení skladu", Value("SELECT Napln FROM PERSONALISTIKA_PracovniPomer WHERE ID=@ID", Pomer))
+            Assert.Equal(3.0, Val(Value("SELECT ZkusebniDoba FROM PERSONALISTIKA_PracovniPomer WHERE ID=@ID", Pomer) & ""))
         Finally
             Value("DELETE FROM a_Ciselnik WHERE ID=@ID", Trida)
         End Try
