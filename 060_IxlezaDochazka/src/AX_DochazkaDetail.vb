@@ -46,18 +46,16 @@ Public Class AX_DochazkaDetail
         ' returns.
         sSQLDTBL = "SELECT * from (" & sSQLDTBL & ") DTBLX WHERE " & _
         "     Datum>=@DatumOd AND " & _
-        "           Datum<=@DatumDo "
+        "           Datum<@DatumDo "
 
         Dim sqlDA As New System.Data.SqlClient.SqlDataAdapter(sSQLDTBL, NETCore.Database.Connection)
         sqlDA.SelectCommand.Parameters.AddWithValue("@IDUzivatel", IDUzivatel)
-        ' The range runs from one second after midnight on the 1st to one second after midnight on
-        ' the 1st of the next month, both ends inclusive. For April 2009 that is 1.4.2009 00:00:01
-        ' to 1.5.2009 00:00:01, so an event stamped exactly 00:00:00 on the 1st falls into the
-        ' previous month's list.
-        sqlDA.SelectCommand.Parameters.AddWithValue("@DatumOd", DateSerial(AxFindBar1.UCTRok, AxFindBar1.UCTMesic, 1).AddSeconds(1))
+        ' The range runs from midnight on the 1st up to, not including, midnight on the 1st of the
+        ' next month. For April 2009 that is 1.4.2009 00:00:00 to 1.5.2009 00:00:00.
+        sqlDA.SelectCommand.Parameters.AddWithValue("@DatumOd", DateSerial(AxFindBar1.UCTRok, AxFindBar1.UCTMesic, 1))
         ' DateSerial rolls month 13 into January of the next year, so December needs no special
         ' case.
-        sqlDA.SelectCommand.Parameters.AddWithValue("@DatumDo", DateSerial(AxFindBar1.UCTRok, AxFindBar1.UCTMesic + 1, 1).AddSeconds(1))
+        sqlDA.SelectCommand.Parameters.AddWithValue("@DatumDo", DateSerial(AxFindBar1.UCTRok, AxFindBar1.UCTMesic + 1, 1))
         Dim sqlDS As New System.Data.DataSet
         sqlDA.Fill(sqlDS, "tbl")
 

@@ -68,14 +68,14 @@ Public Class AX_DochazkaHromadne
             ' The query is wrapped so the date filter applies to the combined result.
             s_sql = "SELECT * from (" & s_sql & ") DTBLX " & _
                     "WHERE      Datum>=@DatumOd AND " & _
-                    "           Datum<=@DatumDo "
+                    "           Datum<@DatumDo "
 
             o_data = New SqlDataAdapter(s_sql, Core.NETCore.Database.Connection)
-            o_data.SelectCommand.Parameters.AddWithValue("@DatumOd", DateSerial(AxFindBar1.UCTRok, AxFindBar1.UCTMesic, 1).AddSeconds(1))
-            ' The range runs from 00:00:01 on the 1st to 00:00:01 on the 1st of the next month,
-            ' both ends inclusive. DateSerial rolls month 13 into January, so December 2024 ends
-            ' at 2025-01-01 00:00:01.
-            o_data.SelectCommand.Parameters.AddWithValue("@DatumDo", DateSerial(AxFindBar1.UCTRok, AxFindBar1.UCTMesic + 1, 1).AddSeconds(1))
+            o_data.SelectCommand.Parameters.AddWithValue("@DatumOd", DateSerial(AxFindBar1.UCTRok, AxFindBar1.UCTMesic, 1))
+            ' The range runs from 00:00:00 on the 1st up to, not including, 00:00:00 on the 1st of
+            ' the next month. DateSerial rolls month 13 into January, so December 2024 ends
+            ' before 2025-01-01 00:00:00.
+            o_data.SelectCommand.Parameters.AddWithValue("@DatumDo", DateSerial(AxFindBar1.UCTRok, AxFindBar1.UCTMesic + 1, 1))
             ds = New DataSet
 
             o_data.Fill(ds, "tbl")
