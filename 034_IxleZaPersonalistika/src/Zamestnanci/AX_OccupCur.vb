@@ -12,6 +12,11 @@ Public Class AX_OccupCur
 
     Public Sub Init(ByVal IDUser As Long, Optional ByVal RDOnly As Boolean = False)
         _rdonly = RDOnly
+        If _rdonly Then
+            ' Read-only hides Add and Delete and keeps Edit, as in AX_Dependants.
+            UltraToolbarsManager1.Tools("fncAdd").SharedProps.Visible = False
+            UltraToolbarsManager1.Tools("fncDelete").SharedProps.Visible = False
+        End If
         _ID = IDUser
         Nacist()
     End Sub

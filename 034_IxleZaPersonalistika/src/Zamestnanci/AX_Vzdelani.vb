@@ -11,6 +11,11 @@ Public Class AX_Vzdelani
 
     Public Sub Init(ByVal IDUser As Long, Optional ByVal RDOnly As Boolean = False)
         _rdonly = RDOnly
+        If _rdonly Then
+            ' Read-only hides Add and Delete and keeps Edit, as in AX_Dependants.
+            Me.UltraToolbarsManager1.Tools("fncAdd").SharedProps.Visible = False
+            Me.UltraToolbarsManager1.Tools("fncDelete").SharedProps.Visible = False
+        End If
         ' A Long beyond Integer range throws here. _ID stays -1 until Init is called.
         _ID = IDUser
         Nacist()
