@@ -1205,7 +1205,7 @@ EndThisSub:
                     cmdPrepocet.CommandText = "UPDATE      DOKLADY_Polozky SET " & _
                                               "            Cena_MJ=Cena_MJ_Cizi * " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem=Cena_Celkem_Cizi * " & Database.cSQLnum(KurzNovy) & ", " & _
-                                              "                   Cena_MJ_DPH= (Cena_Celkem_DPH_Cizi / Mnozstvi_Vydej) * " & Database.cSQLnum(KurzNovy) & ", " & _
+                                              "                   Cena_MJ_DPH= (Cena_Celkem_DPH_Cizi / ABS(Mnozstvi_Vydej)) * " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem_DPH=Cena_Celkem_DPH_Cizi * " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_MJ_PoSleve=Cena_MJ_PoSleve_Cizi * " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem_PoSleve=Cena_Celkem_PoSleve_Cizi * " & Database.cSQLnum(KurzNovy) & ", " & _
@@ -1215,7 +1215,7 @@ EndThisSub:
                     cmdPrepocet.CommandText = "UPDATE      DOKLADY_Polozky SET " & _
                                               "            Cena_MJ=Cena_MJ_Cizi / " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem=Cena_Celkem_Cizi / " & Database.cSQLnum(KurzNovy) & ", " & _
-                                              "                   Cena_MJ_DPH= (Cena_Celkem_DPH_Cizi / Mnozstvi_Vydej) / " & Database.cSQLnum(KurzNovy) & ", " & _
+                                              "                   Cena_MJ_DPH= (Cena_Celkem_DPH_Cizi / ABS(Mnozstvi_Vydej)) / " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem_DPH=Cena_Celkem_DPH_Cizi / " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_MJ_PoSleve=Cena_MJ_PoSleve_Cizi / " & Database.cSQLnum(KurzNovy) & ", " & _
                                               "                   Cena_Celkem_PoSleve=Cena_Celkem_PoSleve_Cizi / " & Database.cSQLnum(KurzNovy) & ", " & _
