@@ -220,8 +220,8 @@ Public NotInheritable Class Logger
                 If httpExc.InnerException IsNot Nothing Then
                     output = "InnerException: " & httpExc.InnerException.Message & vbCrLf &
                               "Source: " & httpExc.InnerException.Source & vbCrLf &
-                              "TargetSite: " & httpExc.InnerException.TargetSite.ToString & vbCrLf &
-                              "StackTrace:" & httpExc.InnerException.StackTrace.ToString & vbCrLf
+                              "TargetSite: " & System.Convert.ToString(httpExc.InnerException.TargetSite) & vbCrLf &
+                              "StackTrace:" & httpExc.InnerException.StackTrace & vbCrLf
                     sw.WriteLine(output)
                 End If
             Else
