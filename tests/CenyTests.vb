@@ -164,6 +164,21 @@ Public Class CenyTests
         End Try
     End Sub
 
+    ''' <summary>An action price to be used always (120) stays the customer's price beside a lower individual price (100).</summary>
+    <Fact>
+    Public Sub ACustomersPriceIsTheActionPriceToBeUsedAlways()
+        Dim Zakaznik = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (N'Akční zákazník CT'); SELECT SCOPE_IDENTITY()"))
+        Dim Akce = CInt(Value("INSERT INTO SKLAD_Produkty_Akce (Nazev, Datum_Od, Datum_Do, Potvrdit_Odberatele, ActionPriceOnly) VALUES (N'Akce CT', dateadd(day, -1, getdate()), dateadd(day, 1, getdate()), 0, 1); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("INSERT INTO SKLAD_Produkty_Akce_Polozky (ID_Akce, ID_Produkt, Cena) VALUES (@ID, " & Skupina & ", 120)", Akce)
+            Value("INSERT INTO SYSTEM_Kontakty_Indivceny (ID_Kontakt, ID_Podprodukt, Cena) VALUES (@ID, " & Produkt & ", 100)", Zakaznik)
+            Assert.Equal(120.0, Core.Shared.NETCore.Ceny.Prodejni.Zakaznika.Cena(Zakaznik, -1, Produkt, False).CenaProdejni, 2)
+        Finally
+            Value("DELETE SKLAD_Produkty_Akce_Polozky WHERE ID_Akce=@ID; DELETE SKLAD_Produkty_Akce WHERE ID=@ID", Akce)
+            Value("DELETE SYSTEM_Kontakty_Indivceny WHERE ID_Kontakt=@ID; DELETE SYSTEM_Kontakty WHERE ID=@ID", Zakaznik)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PriceMgm_ReferencePriceRuleIsSavedWithItsSuppliersInOrder()
         Try
