@@ -308,6 +308,15 @@ Public Class VydejkaEditorTests
         Return ID
     End Function
 
+    ''' <summary>A rate change keeping the note's currency leaves a returned item (-2 pieces, VAT -42) a unit VAT of -21.</summary>
+    <Fact>
+    Public Sub PrepocetKurzem_KeepsAReturnedItemsUnitVATNegative()
+        Dim ID = CInt(Value("INSERT INTO DOKLADY_Prijemky (ID_Dodavatel) VALUES (@ID) SELECT SCOPE_IDENTITY()", Partner))
+        Value("INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Doklad, Mnozstvi_Vydej, Cena_Celkem_DPH_Cizi) VALUES (@ID, -1, -2, -42)", ID)
+        Assert.True(Core.NETCore.Warehouse.Vydejka.PrepocetPolozekKurzem(ID, Core.NETCore.Warehouse.Vydejka.ZpusbZmenyKurzu.NechatCastkyVCizi, 1))
+        Assert.Equal(-21.0, CDbl(Value("SELECT Cena_MJ_DPH FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID", ID)))
+    End Sub
+
     ''' <summary>Closing the editor with Storno drops the items not written to stock; the note stays.</summary>
     <Fact>
     Public Sub Editor_StornoDropsItemsNotWrittenToStock()
