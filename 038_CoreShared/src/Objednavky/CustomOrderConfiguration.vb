@@ -334,7 +334,7 @@ Namespace Objednavky
                     dr = cmd.ExecuteReader
                     Do While dr.Read
                         Dim _Rule As New CustomOrderConfigurationItemIntraday(CInt(dr("ID")), CInt(dr("IDSklad")), CInt(dr("IDStredisko")), CInt(dr("SortIndex")), CInt(dr("IDWhsOption")), Val(dr("OrderHourFrom") & ""), Val(dr("OrderMinuteFrom") & ""), Val(dr("OrderHour") & ""), Val(dr("OrderMinute") & ""), Val(dr("IDDoprava") & ""), IIf(Val(dr("EnableQtyAlternative") & "") = 1, True, False), IIf(Val(dr("EnableTimeAlternative") & "") = 1, True, False), dr("ValidMo") = 1, dr("ValidTu") = 1, dr("ValidWe") = 1, dr("ValidTh") = 1, dr("ValidFr") = 1, dr("ValidSa") = 1, dr("ValidSu") = 1)
-                        iCustomOrder_IntradayConfiguration.Add(_Rule.SortIndex & "_" & _Rule.IDRule, _Rule)
+                        iCustomOrder_IntradayConfiguration.Add(Format(_Rule.SortIndex, "0000000000") & "_" & _Rule.IDRule, _Rule)
                     Loop
                     Database.Close(dr, cmd)
 
@@ -342,7 +342,7 @@ Namespace Objednavky
                     dr = cmd.ExecuteReader
                     Do While dr.Read
                         Dim _Rule As New CustomOrderConfigurationItemStock(CInt(dr("ID")), CInt(dr("IDSklad")), CInt(dr("IDStredisko")), CInt(dr("SortIndex")), CInt(dr("IDWhsOption")), Val(dr("OrderHourFrom") & ""), Val(dr("OrderMinuteFrom") & ""), Val(dr("OrderHour") & ""), Val(dr("OrderMinute") & ""), Val(dr("IDDoprava") & ""), IIf(Val(dr("EnableQtyAlternative") & "") = 1, True, False), IIf(Val(dr("EnableTimeAlternative") & "") = 1, True, False), dr("ValidMo") = 1, dr("ValidTu") = 1, dr("ValidWe") = 1, dr("ValidTh") = 1, dr("ValidFr") = 1, dr("ValidSa") = 1, dr("ValidSu") = 1)
-                        iCustomOrder_StockConfiguration.Add(_Rule.SortIndex & "_" & _Rule.IDRule, _Rule)
+                        iCustomOrder_StockConfiguration.Add(Format(_Rule.SortIndex, "0000000000") & "_" & _Rule.IDRule, _Rule)
                     Loop
                     Database.Close(dr, cmd)
 
@@ -350,7 +350,7 @@ Namespace Objednavky
                     dr = cmd.ExecuteReader
                     Do While dr.Read
                         Dim _Rule As New CustomOrderConfigurationItemStockProducent(CInt(dr("ID")), CInt(dr("IDSklad")), CInt(dr("IDStredisko")), CInt(dr("SortIndex")), CInt(dr("IDWhsOption")), Val(dr("OrderHourFrom") & ""), Val(dr("OrderMinuteFrom") & ""), Val(dr("OrderHour") & ""), Val(dr("OrderMinute") & ""), Val(dr("IDDoprava") & ""), IIf(Val(dr("EnableQtyAlternative") & "") = 1, True, False), IIf(Val(dr("EnableTimeAlternative") & "") = 1, True, False), dr("ValidMo") = 1, dr("ValidTu") = 1, dr("ValidWe") = 1, dr("ValidTh") = 1, dr("ValidFr") = 1, dr("ValidSa") = 1, dr("ValidSu") = 1)
-                        iCustomOrder_StockProducentConfiguration.Add(_Rule.SortIndex & "_" & _Rule.IDRule, _Rule)
+                        iCustomOrder_StockProducentConfiguration.Add(Format(_Rule.SortIndex, "0000000000") & "_" & _Rule.IDRule, _Rule)
                     Loop
                     Database.Close(dr, cmd)
                 End If
