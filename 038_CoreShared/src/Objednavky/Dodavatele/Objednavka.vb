@@ -144,7 +144,7 @@ Public Class Objednavka
                         If mj < 0 Then mj = 0
                     End If
 
-                    If mj = 0 Then
+                    If CInt(mj) = 0 Then
                         Continue While
                     Else
                         Dim newOrderItem As New RALMETEC.PotentialOrderItem(isThisCurrentProdukt, id_produkt, id_sklad, CInt(mj), GlobalPricing)
