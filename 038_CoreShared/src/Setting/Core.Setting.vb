@@ -14,8 +14,11 @@ Public Class Service
         ' Inserts only when the SET_ID row is absent, so a stored value is never overwritten and
         ' callers can run this before every UPDATE.
         Dim P As New SqlClient.SqlCommand("IF NOT EXISTS(SELECT * FROM Z_SYSTEM_GLOBAL_SETTING WHERE  SET_ID=" & ID & ") BEGIN INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID,SET_VALUE)  SELECT " & ID & ",'" & Database.CorrectSQLString(DefaultValue, 50) & "' END ", Database.Connection)
-        P.ExecuteNonQuery()
-        Database.Close(P)
+        Try
+            P.ExecuteNonQuery()
+        Finally
+            Database.Close(P)
+        End Try
     End Sub
 
 
