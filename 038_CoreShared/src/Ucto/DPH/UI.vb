@@ -33,8 +33,11 @@ Public Class UI
         ' Val, which becomes -1 below.
         strSQL = "SELECT ID from GLOBAL_DPH_Sazby WHERE Hodnota=" & Database.cSQLnum(Value)
         Dim cmdDPH As SqlClient.SqlCommand = New SqlClient.SqlCommand(strSQL, Database.Connection)
-        SazbaID = CInt(Val(cmdDPH.ExecuteScalar() & ""))
-        Database.Close(cmdDPH)
+        Try
+            SazbaID = CInt(Val(cmdDPH.ExecuteScalar() & ""))
+        Finally
+            Database.Close(cmdDPH)
+        End Try
 
         If SazbaID = 0 Then SazbaID = -1
 
