@@ -79,6 +79,7 @@ Public Class InterfaceFunctions
 
     Shared Function cStringDate(ByVal d As Object, ByVal Format As String, ByVal NullText As String) As String
         Try
+            If d Is Nothing OrElse IsDBNull(d) Then Return NullText
             cStringDate = Strings.Format(d, Format)
         Catch
             cStringDate = NullText
@@ -92,10 +93,11 @@ Public Class InterfaceFunctions
         If Trim$(num).Length = 0 Then
             Return 0
         End If
-        ' Commas become points and spaces are dropped first, so "1 234,5" becomes "1234.5". CDbl
-        ' follows the current culture. If it rejects the point, the last attempt retries with a
-        ' comma. Text that still fails gives 0.
-        num = Replace(num, ",", ".")
+        ' Commas become the current culture's decimal separator and spaces are dropped first, so
+        ' "1 234,5" becomes "1234,5" in Czech and "1234.5" in English. CDbl follows the current
+        ' culture. If it rejects a point, the last attempt retries with a comma. Text that still
+        ' fails gives 0.
+        num = Replace(num, ",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         num = Replace(num, " ", "")
         Try
             cSysnum = CDbl(num)
