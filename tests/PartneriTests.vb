@@ -462,9 +462,12 @@ Public Class PartneriTests
                                            d.Close()
                                        End Sub))
         Assert.Equal({True, True}, Znovu)
+        ' Two rules whose sort indexes have different digit counts run in numeric order.
+        Sql("INSERT INTO SYSTEM_Kontakty_SettingsOrder (IDPartner, ActiveRule, IDOrderType, IDSklad, IDStredisko, SortIndex, IDWhsOption, ValidMo, ValidTu, ValidWe, ValidTh, ValidFr, ValidSa, ValidSu) VALUES (@P0, 1, 0, 1, 1, 10, 0, 1, 1, 1, 1, 1, 1, 1), (@P0, 1, 0, 1, 1, 2, 0, 1, 1, 1, 1, 1, 1, 1)", P)
         Dim Konfigurace As New Core.Shared.Objednavky.CustomOrderConfiguration(P)
         Assert.True(Konfigurace.CustomOrder)
         Assert.True(Konfigurace.CustomOrder_BasicAllow)
+        Assert.Equal({2, 10}, Konfigurace.CustomOrder_BasicConfiguration.Values.Select(Function(r) r.SortIndex))
     End Sub
 
     <Fact>
