@@ -662,35 +662,48 @@ Public Class Sklad_Prodeje
         SetTlacitka()
     End Sub
     ''' <summary>
-    ''' With a row selected, tools are only switched on, never off. A tool enabled for an earlier
-    ''' row stays enabled when the new row's ID is not positive. All tools are disabled only when
-    ''' nothing is selected.
+    ''' With a row selected, each tool is enabled when the row's ID for it is positive and disabled
+    ''' otherwise. All tools are disabled when nothing is selected.
     ''' </summary>
     Private Sub SetTlacitka()
         Try
             If Grd.Selected.Rows.Count > 0 Then
                 ' Appending "" turns a DBNull cell into an empty string, and Val of that is 0. A
-                ' missing ID therefore leaves the tool unchanged.
+                ' missing ID therefore disables the tool.
                 If Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("Karta podproduktu").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("Karta podproduktu").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = False
                 End If
                 If Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = True
+                Else
+                    UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = False
                 End If
             Else
                 UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
