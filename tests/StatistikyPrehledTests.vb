@@ -179,6 +179,10 @@ Public Class StatistikyPrehledTests
         Vydej(Prodejci(0), 50, 0)
         Vydej(Prodejci(0), 1000, 1)
         Vydej(Prodejci(1), 250, 0)
+        ' A turnover with a fraction keeps it in the chart in the Czech culture.
+        Dim Zlomek = Insert("UZIVATELE", "INSERT INTO UZIVATELE (Jmeno, Prijmeni, Je_Uzivatel) VALUES (N'Prodejce', N'C041', 1)")
+        Vydej(Zlomek, 12, 0)
+        Value("UPDATE DOKLADY_Polozky SET Cena_Celkem_PoSleve=12.5 WHERE ID_Prodejce=" & Zlomek)
         Using f = Otevrit()
             Klik(f, "50")
             Dim Sestava = Zalozky(f).Tabs("50").TabPage.Controls(0)
@@ -196,6 +200,18 @@ Public Class StatistikyPrehledTests
             Dim Data = CType(Find(Of Infragistics.Win.UltraWinChart.UltraChart)(Sestava, "UC").DataSource, DataTable)
             Assert.Equal(150.0, CDbl(Data.Rows(0)("A041 Prodejce_" & Prodejci(0))))
             Assert.Equal(250.0, CDbl(Data.Rows(0)("B041 Prodejce_" & Prodejci(1))))
+            Assert.Equal(12.5, CDbl(Data.Rows(0)("C041 Prodejce_" & Zlomek)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub JineObdobi_OpensTheVariantOfItsItem()
+        ' 106 is the issues in another period, 107 the receipts.
+        Using f = Otevrit()
+            Klik(f, "106")
+            Klik(f, "107")
+            Assert.Equal("ÚČETNÍ - Přehled výdejů v jiném období", Zalozky(f).Tabs("106").Text)
+            Assert.Equal("ÚČETNÍ - Přehled příjmů v jiném období", Zalozky(f).Tabs("107").Text)
         End Using
     End Sub
 

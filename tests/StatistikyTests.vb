@@ -205,11 +205,14 @@ Public Class StatistikyTests
         Dim Pokladni = Insert("UZIVATELE", "INSERT INTO UZIVATELE (Jmeno, Prijmeni, Je_Uzivatel) VALUES (N'Pokladní', N'Čtyřicetjedna', 1)")
         Insert("DOKLADY_PrijmoveDoklady", "INSERT INTO DOKLADY_PrijmoveDoklady (Datum, ID_Druh, ID_Uzivatel, ID_Mena, Castka) VALUES (getdate(), 1, " & Pokladni & ", 1, 1000)")
         Insert("DOKLADY_PrijmoveDoklady", "INSERT INTO DOKLADY_PrijmoveDoklady (Datum, ID_Druh, ID_Uzivatel, ID_Mena, Castka) VALUES (getdate(), 2, " & Pokladni & ", 1, 300)")
+        ' A voucher without a currency counts in the column keyed -1.
+        Insert("DOKLADY_PrijmoveDoklady", "INSERT INTO DOKLADY_PrijmoveDoklady (Datum, ID_Druh, ID_Uzivatel, Castka) VALUES (getdate(), 1, " & Pokladni & ", 200)")
         Dim f As New IxleZa.Statistiky.FrmPrehledPokladen
         f.Show()
         Dim Jmeno = Core.NETCore.Users.User.JmenoUzivatele(Pokladni)
         Dim r = Radek(Find(Of UltraGrid)(f, "Grd"), "Osoba", Jmeno)
         Assert.Equal(700.0, CDbl(r.Cells("1").Value))
+        Assert.Equal(200.0, CDbl(r.Cells("-1").Value))
     End Sub
     <Fact>
     Public Sub HodnoceniDodavatele()
