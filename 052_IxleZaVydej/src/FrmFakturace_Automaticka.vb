@@ -841,7 +841,7 @@ Dokonceni:
             ' quantity. A cost of 80 and a price of 84 give 5.0, which is not flagged; a price of
             ' 83 gives 3.75, which is. Items without a purchase price get 100 and are never
             ' flagged.
-            Commander.CommandText = "SELECT ID, ID_Produkt, isnull(CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END,0.00)  as Obchodni_Marze_Procenta  FROM DOKLADY_Polozky with (nolock) where ID_Prijemka=@IDPrijemka"
+            Commander.CommandText = "SELECT ID, ID_Produkt, isnull(CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / NULLIF(DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej, 0) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END,0.00)  as Obchodni_Marze_Procenta  FROM DOKLADY_Polozky with (nolock) where ID_Prijemka=@IDPrijemka"
             myReader = Commander.ExecuteReader
 
             While myReader.Read

@@ -74,8 +74,8 @@ Partial Public Class ctlPolozkyDokladu
                    "	CASE WHEN isnull(PrijmoutNaSklad,0)=1 AND isnull(PrijmutoNaSklad,0)=0 AND Mnozstvi_Vydej > 0.0 AND isnull(SKLAD_Karty.MJ_FIFO,0.0) < Mnozstvi_Vydej " & _
                 "	     THEN 23 " & _
                      "  		  ELSE " & _
-                     "  		      CASE WHEN isnull((CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END),0) < 5.0 AND DOKLADY_Polozky.ID_Typ=" & Core.NETCore.Obchod.PolozkaDokladu.enumTypPolozky.BezPomoci & " THEN 1 " & _
-                    "  		      WHEN isnull((CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END),0) >= 5.0 AND DOKLADY_Polozky.ID_Typ=" & Core.NETCore.Obchod.PolozkaDokladu.enumTypPolozky.BezPomoci & " THEN 2 " & _
+                     "  		      CASE WHEN isnull((CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / NULLIF(DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej, 0) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END),0) < 5.0 AND DOKLADY_Polozky.ID_Typ=" & Core.NETCore.Obchod.PolozkaDokladu.enumTypPolozky.BezPomoci & " THEN 1 " & _
+                    "  		      WHEN isnull((CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / NULLIF(DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej, 0) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END),0) >= 5.0 AND DOKLADY_Polozky.ID_Typ=" & Core.NETCore.Obchod.PolozkaDokladu.enumTypPolozky.BezPomoci & " THEN 2 " & _
                      "  		  ELSE " & _
                      "  		      0 " & _
                      "  		  END " & _
@@ -111,7 +111,7 @@ Partial Public Class ctlPolozkyDokladu
                      "           DOKLADY_Polozky.Cena_MJ_Nakupni as Cena_Sklad_MJ ,  " & _
                      "           DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej as Cena_Sklad ,  " & _
                      "           Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)  as Obchodni_Marze ,  " & _
-                    "           CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END  as Obchodni_Marze_Procenta ,  " & _
+                    "           CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / NULLIF(DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej, 0) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END  as Obchodni_Marze_Procenta ,  " & _
                      "           ''," & _
                      "           " & IIf(Me.ZobrazenaMena = ItemCurrencyView._Default, "DOKLADY_Polozky.Cena_MJ", "DOKLADY_Polozky.Cena_MJ_Cizi as Cena_MJ") & ", " & _
                      "           " & IIf(Me.ZobrazenaMena = ItemCurrencyView._Default, "DOKLADY_Polozky.Cena_Celkem", "DOKLADY_Polozky.Cena_Celkem_Cizi as Cena_Celkem") & ", " & _
@@ -176,7 +176,7 @@ Partial Public Class ctlPolozkyDokladu
         ' query, only type 1 uses the group code and name here. RowIndicatorID takes only the
         ' values 0, 1 and 2, with no 23 stock flag. ID_Dodavatel, MinMax and Points are not
         ' returned.
-        Dim sSQLParent As String = "SELECT     DOKLADY_Polozky.ID,             DOKLADY_Polozky.ID_Doklad ,             DOKLADY_Polozky.ID_Typ,             DOKLADY_Polozky.ID_Prijemka,             DOKLADY_Polozky.ID_Produkt,            DOKLADY_Polozky.ID_SkladKarta,            DOKLADY_Polozky.ID_DruhPohybu,             DOKLADY_Polozky.ID_MJednotka,             isnull(isnull(ParentItem2.ID ,ParentItem.ID),-1) as ID_PolozkaZdroj , 			 DokladPuvodni.ID as ID_DokladPuvodni ,            DOKLADY_Polozky.PrijmoutNaSklad ,             DOKLADY_Polozky.PrijmutoNaSklad ,             OBJEDNAVKY.ID as ID_Objednavka , 			 CASE WHEN isnull((CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END),0) < 5.0 AND DOKLADY_Polozky.ID_Typ=" & Core.NETCore.Obchod.PolozkaDokladu.enumTypPolozky.BezPomoci & " THEN 1  WHEN isnull((CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END),0) >= 5.0 AND DOKLADY_Polozky.ID_Typ=" & Core.NETCore.Obchod.PolozkaDokladu.enumTypPolozky.BezPomoci & " THEN 2  ELSE  0 END as RowIndicatorID, " & _
+        Dim sSQLParent As String = "SELECT     DOKLADY_Polozky.ID,             DOKLADY_Polozky.ID_Doklad ,             DOKLADY_Polozky.ID_Typ,             DOKLADY_Polozky.ID_Prijemka,             DOKLADY_Polozky.ID_Produkt,            DOKLADY_Polozky.ID_SkladKarta,            DOKLADY_Polozky.ID_DruhPohybu,             DOKLADY_Polozky.ID_MJednotka,             isnull(isnull(ParentItem2.ID ,ParentItem.ID),-1) as ID_PolozkaZdroj , 			 DokladPuvodni.ID as ID_DokladPuvodni ,            DOKLADY_Polozky.PrijmoutNaSklad ,             DOKLADY_Polozky.PrijmutoNaSklad ,             OBJEDNAVKY.ID as ID_Objednavka , 			 CASE WHEN isnull((CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / NULLIF(DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej, 0) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END),0) < 5.0 AND DOKLADY_Polozky.ID_Typ=" & Core.NETCore.Obchod.PolozkaDokladu.enumTypPolozky.BezPomoci & " THEN 1  WHEN isnull((CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / NULLIF(DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej, 0) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END),0) >= 5.0 AND DOKLADY_Polozky.ID_Typ=" & Core.NETCore.Obchod.PolozkaDokladu.enumTypPolozky.BezPomoci & " THEN 2  ELSE  0 END as RowIndicatorID, " & _
          "           a_Ciselnik.Val_4 AS MJ_Format,  " & _
          "           DOKLADY_Polozky.Je_Zaokrouhleni,  " & _
          "           DOKLADY_Polozky_Typy.Nazev as TypPolozky , " & _
@@ -208,7 +208,7 @@ Partial Public Class ctlPolozkyDokladu
          "           DOKLADY_Polozky.Cena_MJ_Nakupni as Cena_Sklad_MJ ,  " & _
          "           DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej as Cena_Sklad ,  " & _
          "           Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)  as Obchodni_Marze ,  " & _
-        "           CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END  as Obchodni_Marze_Procenta ,  " & _
+        "           CASE WHEN isnull(Cena_MJ_Nakupni,0)=0 THEN 100 ELSE  100 / NULLIF(DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej, 0) *  (Cena_Celkem_PoSleve - (DOKLADY_Polozky.Cena_MJ_Nakupni * Mnozstvi_Vydej)) END  as Obchodni_Marze_Procenta ,  " & _
          "           ''," & _
          "           " & IIf(Me.ZobrazenaMena = ItemCurrencyView._Default, "DOKLADY_Polozky.Cena_MJ", "DOKLADY_Polozky.Cena_MJ_Cizi as Cena_MJ") & ", " & _
          "           " & IIf(Me.ZobrazenaMena = ItemCurrencyView._Default, "DOKLADY_Polozky.Cena_Celkem", "DOKLADY_Polozky.Cena_Celkem_Cizi as Cena_Celkem") & ", " & _
