@@ -221,6 +221,36 @@ Public Class StatistikyPrehledTests
         Insert("DOKLADY_Polozky", "INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_DruhPohybu, ID_Prodejce, Mnozstvi_Vydej, Cena_Celkem_PoSleve) VALUES (" & Doklad & ", 1, 2, " & Prodejce & ", 1, " & Castka & ")")
     End Sub
 
+    <Theory>
+    <InlineData("9")>
+    <InlineData("10")>
+    Public Sub ObratyOdberatelu_CountTheCustomersIssueOnce(Key As String)
+        ' The customers' turnover (9) and its course (10): today's issue to a customer who has the
+        ' same phone number twice; a line with a buying price and no quantity adds nothing.
+        For i = 1 To 2
+            Insert("SYSTEM_Kontakty_SeznamKontaktu", "INSERT INTO SYSTEM_Kontakty_SeznamKontaktu (KontaktID, TypKontaktuID, ObsahKontaktu) VALUES (" & Odberatel1 & ", 421, N'777041')")
+        Next
+        Dim Doklad = Insert("DOKLADY_Prijemky", "INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, ID_Dodavatel, ID_DruhVydeje) VALUES (2, getdate(), " & Odberatel1 & ", 1)")
+        For Each Radek In {"2, 5, 100", "0, 5, 0"}
+            Insert("DOKLADY_Polozky", "INSERT INTO DOKLADY_Polozky (ID_Prijemka, ID_Typ, ID_DruhPohybu, Mnozstvi_Vydej, Cena_MJ_Nakupni, Cena_Celkem_PoSleve) VALUES (" & Doklad & ", 1, 2, " & Radek & ")")
+        Next
+        Using f = Otevrit()
+            Klik(f, Key)
+            Dim Sestava = Zalozky(f).Tabs(Key).TabPage.Controls(0)
+            Dim Caption = Find(Of Core.IxlezaCaption)(Sestava, "IxlezaCaption1")
+            Caption.DateFrom = Date.Today
+            Caption.DateTo = Date.Today
+            Core.[Shared].ErrorHandler.IsUiEnabled = True
+            Try
+                Assert.Empty(Hlaseni(Sub() Find(Of Button)(Caption, "BtnRefresh").PerformClick()))
+            Finally
+                Core.[Shared].ErrorHandler.IsUiEnabled = False
+            End Try
+            Dim Grd = Find(Of UltraGrid)(Sestava, "Grd")
+            Assert.Equal(100.0, CDbl(Enumerable.Range(0, Grd.Rows.Count).Select(Function(i) Grd.Rows(i)).First(Function(r) CInt(r.Cells("ID").Value) = Odberatel1).Cells("Obrat").Value))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub SpecialReports_ShowOnlyWithTheirSetting()
         Using f = Otevrit()
