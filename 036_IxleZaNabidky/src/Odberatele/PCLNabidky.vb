@@ -103,6 +103,7 @@ Namespace Odberatele
                 End If
             Catch ex As Exception
                 ' False covers both a cancelled dialog and an exception.
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
                 Return False
             Finally
                 If Form IsNot Nothing Then Form.Dispose()
