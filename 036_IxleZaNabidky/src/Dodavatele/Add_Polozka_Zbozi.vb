@@ -103,6 +103,7 @@ Public Class Add_Polozka_Zbozi
         Dim RS As New ADODB.Recordset
 
         RS.Open("SELECT * from NABIDKY_Polozky where ID=" & iID, Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+        Try
 
         If Not RS.EOF Then
 
@@ -123,8 +124,11 @@ Public Class Add_Polozka_Zbozi
             RS.Update()
 
         End If
-        RS.Close()
-        RS = Nothing
+        Finally
+            If Not RS.EOF AndAlso RS.EditMode <> ADODB.EditModeEnum.adEditNone Then RS.CancelUpdate()
+            RS.Close()
+            RS = Nothing
+        End Try
 
     End Sub
 #End Region
@@ -232,7 +236,12 @@ Public Class Add_Polozka_Zbozi
         If Me.DialogResult = System.Windows.Forms.DialogResult.OK Or Me.DialogResult = System.Windows.Forms.DialogResult.Retry Then
 
             If ValidateForm() Then
-                Ulozit()
+                Try
+                    Ulozit()
+                Catch ex As Exception
+                    Ixleza.Controls.UI.MsgboxTranslated(ex.Message, MsgBoxStyle.Critical, Nothing, "")
+                    e.Cancel = True
+                End Try
             Else
                 e.Cancel = True
             End If

@@ -103,6 +103,7 @@ Public Class Nabidka
         Dim recSet As New ADODB.Recordset
         recSet.Open("SELECT * from NABIDKY WHERE ID=" & iID, _
                      Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+        Try
         If Not recSet.EOF Then
             recSet.Fields.Item("ID_Typ").Value = Core.NETCore.Nabidky.Enums.Typ.Dodavatel
             ' Number, date, branch and creator are written only for a new offer. Later saves keep
@@ -162,8 +163,11 @@ Public Class Nabidka
             ' When the row is missing, nothing is written and no error is raised.
             recSet.Update()
         End If
-        recSet.Close()
-        recSet = Nothing
+        Finally
+            If Not recSet.EOF AndAlso recSet.EditMode <> ADODB.EditModeEnum.adEditNone Then recSet.CancelUpdate()
+            recSet.Close()
+            recSet = Nothing
+        End Try
     End Sub
 
     Private Sub BtnStorno_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnStorno.Click
@@ -182,7 +186,12 @@ Public Class Nabidka
         Select Case Me.DialogResult
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
-                    Ulozit()
+                    Try
+                        Ulozit()
+                    Catch ex As Exception
+                        Ixleza.Controls.UI.MsgboxTranslated(ex.Message, MsgBoxStyle.Critical, Nothing, "")
+                        e.Cancel = True
+                    End Try
                 Else
                     e.Cancel = True
                 End If
