@@ -59,7 +59,7 @@ Namespace Odberatele
                 ' type, gives an empty string.
                 Dim Sql As String = _
                 " SELECT     NABIDKY_Polozky.ID,            NABIDKY_Polozky.ID_Typ,            NABIDKY_Polozky.ID_Nabidka,            NABIDKY_Polozky.ID_Pripad,            NABIDKY_Polozky.ID_Produkt," & _
-                "            CASE WHEN isnull(NABIDKY_Polozky.ID_Typ,-1)=1 THEN std_Produkty.Kod_Zbozi + ' ' + std_Produkty.Nazev_Polozky + ' ' + SYSTEM_Kontakty.JeDodavatel_Zkratka WHEN isnull(NABIDKY_Polozky.ID_Typ,-1)=7 THEN NABIDKY_Polozky.Nazev_2 ELSE '' END as Polozka,            NABIDKY_Polozky.Mnozstvi,            NABIDKY_Polozky.Cena_MJ,            NABIDKY_Polozky.Cena_Celkem,            NABIDKY_Polozky.Poznamka" & _
+                "            CASE WHEN isnull(NABIDKY_Polozky.ID_Typ,-1)=1 THEN std_Produkty.Kod_Zbozi + ' ' + std_Produkty.Nazev_Polozky + ' ' + isnull(SYSTEM_Kontakty.JeDodavatel_Zkratka,'') WHEN isnull(NABIDKY_Polozky.ID_Typ,-1)=7 THEN NABIDKY_Polozky.Nazev_2 ELSE '' END as Polozka,            NABIDKY_Polozky.Mnozstvi,            NABIDKY_Polozky.Cena_MJ,            NABIDKY_Polozky.Cena_Celkem,            NABIDKY_Polozky.Poznamka" & _
                 " FROM       NABIDKY_Polozky" & _
                 "            LEFT JOIN" & _
                 "            SKLAD_Produkty" & _
