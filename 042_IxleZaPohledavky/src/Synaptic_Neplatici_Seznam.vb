@@ -271,8 +271,8 @@ Public Class Synaptic_Neplatici_Seznam
                         ' paid). It gives ANO only when the two sums are exactly equal. Any
                         ' Je_Uhrazeno value other than 0 or 1 leaves the '---' from the query.
                         If Val(e.Row.Cells("Je_Uhrazeno").Value & "") = 0 Then
-                            If Val(e.Row.Cells("Castka_Uhrazena").Value & "") > 0 Then 'castecne uhrazena
-                                If Val(e.Row.Cells("Castka_Uhrazena").Value & "") <> Val(e.Row.Cells("Castka_Fakturovano").Value & "") Then
+                            If Core.NETCore.Database.cSysnum(e.Row.Cells("Castka_Uhrazena").Value & "") > 0 Then 'castecne uhrazena
+                                If Core.NETCore.Database.cSysnum(e.Row.Cells("Castka_Uhrazena").Value & "") <> Core.NETCore.Database.cSysnum(e.Row.Cells("Castka_Fakturovano").Value & "") Then
                                     e.Row.Cells("Uhrazeno").Value = "Částečně"
                                 Else
                                     e.Row.Cells("Uhrazeno").Value = "ANO"

@@ -228,8 +228,8 @@ Public Class Synaptic_Pohledavky_Doklady
             If Val(e.Row.Cells("Je_Uhrazeno").Value & "") = 0 Then
 
 
-                If Val(e.Row.Cells("Castka_Uhrazena").Value & "") > 0 Then
-                    If Val(e.Row.Cells("Castka_Uhrazena").Value & "") <> Val(e.Row.Cells("Castka_Fakturovano").Value & "") Then
+                If Core.NETCore.Database.cSysnum(e.Row.Cells("Castka_Uhrazena").Value & "") > 0 Then
+                    If Core.NETCore.Database.cSysnum(e.Row.Cells("Castka_Uhrazena").Value & "") <> Core.NETCore.Database.cSysnum(e.Row.Cells("Castka_Fakturovano").Value & "") Then
                         e.Row.Cells("Uhrazeno").Value = "Částečně"
                     Else
                         e.Row.Cells("Uhrazeno").Value = "Uhrazeno"

@@ -247,11 +247,11 @@ Public Class Synaptic_Banka_Zavazky
                 Select Case Val(e.Row.Cells("Je_Uhrazeno").Value & "")
 
                     Case 0
-                        If Val(e.Row.Cells("Castka_Uhrazena").Value & "") > 0 Then
+                        If cSysnum(e.Row.Cells("Castka_Uhrazena").Value & "") > 0 Then
                             ' A document counts as paid only when the paid amount equals the
                             ' invoiced amount exactly; any other positive payment is shown as
                             ' partial.
-                            If Val(e.Row.Cells("Castka_Uhrazena").Value & "") = Val(e.Row.Cells("Castka_Fakturovano").Value & "") Then
+                            If cSysnum(e.Row.Cells("Castka_Uhrazena").Value & "") = cSysnum(e.Row.Cells("Castka_Fakturovano").Value & "") Then
                                 e.Row.Cells("Stav").Value = "Uhrazeno"
                             Else
                                 e.Row.Cells("Stav").Value = "Částečně"
