@@ -247,8 +247,7 @@ Public Class Synaptic_Pohledavky_Reseni
 
                 Call Nacist()
             End If
-        Catch
-        End Try
+        Catch ex As Exception : ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod()) : End Try
     End Sub
 
     Public Sub Edit()
