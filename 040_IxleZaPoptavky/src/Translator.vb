@@ -1561,10 +1561,9 @@ Public Class Translator
                 ' Same rule for buttons. This happens before the tag check, so buttons with fixed,
                 ' untranslated text also get word trimming.
                 If TypeOf c Is Ixleza.Controls.IStandardButton Then CType(c, Ixleza.Controls.IStandardButton).Appearance.TextTrimming = Infragistics.Win.TextTrimming.EllipsisWord
-                ' Tag is typed Object, so the Contains call below is bound at run time. A tag of a
-                ' type with no Contains member throws here, and the Catch then ends the walk of
-                ' this container level.
-                If c.Tag IsNot Nothing Then
+                ' Tag is typed Object, so the Contains call below is bound at run time. Only a
+                ' String tag is read; a tag of another type is skipped.
+                If TypeOf c.Tag Is String Then
                     ' String.Contains compares ordinally and is case-sensitive, so "<ls:" or
                     ' "<Ls:" is not recognised and the control keeps its text.
                     If c.Tag.Contains("<LS:") Then

@@ -1001,10 +1001,9 @@ Public Class Translator
 
                 ' A control without a Tag keeps its text, but its children are still visited
                 ' below.
-                If control.Tag IsNot Nothing Then
-                    ' Tag is Object, so Contains is late bound. It works for String tags. A tag of
-                    ' a type with no Contains member throws here, which ends the loop through the
-                    ' Catch above. The test is case-sensitive, so a tag written as "<ls:" is not
+                If TypeOf control.Tag Is String Then
+                    ' Tag is Object, so Contains is late bound. Only a String tag is read; a tag of
+                    ' another type is skipped. The test is case-sensitive, so a tag written as "<ls:" is not
                     ' recognized and the control keeps its text.
                     If control.Tag.Contains("<LS:") Then
 
