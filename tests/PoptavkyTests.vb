@@ -33,6 +33,7 @@ Public Class PoptavkyTests
         For Each ID In Partneri
             Value("DELETE FROM POPTAVKY_Polozky WHERE ID_Poptavka IN (SELECT ID FROM POPTAVKY WHERE ID_Kontakt=@ID)", ID)
             Value("DELETE FROM POPTAVKY WHERE ID_Kontakt=@ID", ID)
+            Value("DELETE FROM PRIPADY WHERE ID_Kontakt=@ID", ID)
             Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", ID)
         Next
         For Each f In Application.OpenForms.Cast(Of Form).ToList
@@ -129,8 +130,8 @@ Public Class PoptavkyTests
 
     ''' <summary>
     ''' POPTAVKY_ODBERATEL: a customer's enquiry saved with OK, then opened with Edit and saved again
-    ''' unchanged, keeps its customer: the card loads the customer by ID with the recipient it has when
-    ''' picked (the customer itself, having no goods recipient of its own).
+    ''' unchanged, keeps its customer and business case: the card loads the customer by ID with the
+    ''' recipient it has when picked (the customer itself, having no goods recipient of its own).
     ''' </summary>
     <Fact>
     Public Sub PoptavkaOdberateleUlozenaZnovuDrziZakaznika()
@@ -142,11 +143,14 @@ Public Class PoptavkyTests
                                                              Find(Of Button)(Karta, "BtnOK").PerformClick()
                                                          End Sub, Sub() ClickTool(Seznam, "Add"))
         Dim ID = CInt(Value("SELECT max(ID) FROM POPTAVKY WHERE ID_Typ=2 AND ID_Kontakt=@ID", Partneri(0)))
+        Dim IDPripad = CInt(Value("INSERT INTO PRIPADY (Cislo, ID_Kontakt) VALUES (N'OP 040', @ID); SELECT SCOPE_IDENTITY()", Partneri(0)))
+        Value("UPDATE POPTAVKY SET ID_Pripad=" & IDPripad & " WHERE ID=@ID", ID)
         Dim Grid = Find(Of UltraGrid)(Seznam, "Grd")
         Grid.Selected.Rows.Clear()
         Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID).Selected = True
         OnDialog("IxleZa.Poptavky.Odberatele.Poptavka", Sub(Karta) Find(Of Button)(Karta, "BtnOK").PerformClick(), Sub() ClickTool(Seznam, "Edit"))
         Assert.Equal(Partneri(0), CInt(Value("SELECT ID_Kontakt FROM POPTAVKY WHERE ID=@ID", ID)))
+        Assert.Equal(IDPripad, CInt(Value("SELECT ID_Pripad FROM POPTAVKY WHERE ID=@ID", ID)))
         Assert.Contains("Test 040 Alfa", Nazvy(Grid))
     End Sub
 

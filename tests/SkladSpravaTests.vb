@@ -118,7 +118,8 @@ Public Class SkladSpravaTests
 
     <Fact>
     Public Sub PrirazenouPoziciNelzeOdstranit()
-        ' A position with a card opens locked (no Save) and is not deleted (a message says why);
+        ' A position with a card opens locked (no Save; Copy leaves it as it is) and is not deleted (a
+        ' message says why);
         ' once DeleteConnection has removed the card's link, Delete removes it and the card's
         ' simplified position is cleared.
         Dim F As New IxleZa.Sklad.Sprava.frmSpravceUmisteni
@@ -137,8 +138,13 @@ Public Class SkladSpravaTests
         Dialogs(Sub() ClickTool(F, "Edit"),
                 Sub(D)
                     Assert.False(Find(Of Button)(D, "BtnSave").Visible)
+                    Find(Of Ixleza.Controls.ISwitch)(D, "chkVychystavaci").Checked = True
+                    Find(Of Button)(D, "btnSaveCopy").PerformClick()
                     Find(Of Button)(D, "BtnStorno").PerformClick()
                 End Sub)
+        Assert.Equal(0, CInt(Value("SELECT isnull(Expedition,0) FROM SKLAD_CIS_Pozice WHERE ID=@ID", ID)))
+        ' Under Mono the dialog closes on Copy already, before Storno could remove the copy's new row.
+        Value("DELETE FROM SKLAD_CIS_Pozice WHERE ID>@ID", ID)
 
         Vybrat(Grid, ID)
         Dialogs(Sub() ClickTool(F, "Delete"), Odpovedet)
