@@ -45,7 +45,7 @@ Public Class Synaptic_Banka_Zavazky
                   "dbo.std_Doklady.DruhDokladu ,            dbo.std_Doklady.VariabilniSymbol,            dbo.std_Doklady.KonstantniSymbol,            " & _
                   "dbo.std_Doklady.SpecifickySymbol,            dbo.std_Doklady.DopravaOB ,            '---' as Stav,            " & _
                   "dbo.std_Doklady.Poznamka FROM       dbo.std_Doklady LEFT OUTER JOIN            dbo.std_HlavniBankovniUcet ON " & _
-                  "dbo.std_Doklady.ID_Kontakt = dbo.std_HlavniBankovniUcet.ID_Kontakt WHERE      ABS(dbo.std_Doklady.Zbyva_Uhradit) > 0.009  "
+                  "dbo.std_Doklady.ID_Kontakt = dbo.std_HlavniBankovniUcet.ID_Kontakt AND dbo.std_HlavniBankovniUcet.ID = (SELECT MIN(U2.ID) FROM dbo.std_HlavniBankovniUcet U2 WHERE U2.ID_Kontakt = dbo.std_Doklady.ID_Kontakt) WHERE      ABS(dbo.std_Doklady.Zbyva_Uhradit) > 0.009  "
 
             ' Each active filter wraps the query built so far as a derived table and adds its own
             ' WHERE, so it sees the outer aliases (Castka, Nazev_Firmy, VariabilniSymbol) rather
