@@ -265,8 +265,8 @@ Public Class Poptavky
             End If
         End If
 
-        ' Opens the first selected row. RowSelect makes that the row that was clicked.
-        If PCL.Edit(CInt(Grd.Selected.Rows(0).Cells("ID").Value)) Then Call Nacist()
+        ' Opens the clicked row, whatever the selection is.
+        If PCL.Edit(CInt(rowUIElem.Row.Cells("ID").Value)) Then Call Nacist()
 
     End Sub
 
