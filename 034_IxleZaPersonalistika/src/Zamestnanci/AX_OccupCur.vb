@@ -95,11 +95,12 @@ Public Class AX_OccupCur
 
     Private Sub Grd_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grd.DoubleClick
         Try
-            ' Opening needs exactly one selected row. Any exception from the dialog is swallowed.
+            ' Opening needs exactly one selected row. Any exception from the dialog is shown.
             If Grd.Selected.Rows.Count = 1 Then
                 fncEdit()
             End If
         Catch
+            UI.MsgboxTranslated(Err.Description)
         End Try
     End Sub
 

@@ -340,12 +340,14 @@ Public Class AX_Priplatky
             End If
         End If
 
-        ' Any exception from the edit dialog is swallowed here.
+        ' Any exception from the edit dialog is shown to the user here.
         Try
             If Me.Grd.Selected.Rows.Count = 1 Then
                 fncEdit()
             End If
-        Catch : End Try
+        Catch
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+        End Try
     End Sub
     Public Sub fncAdd()
 

@@ -197,12 +197,13 @@ Public Class AX_Srazky
             End If
         End If
 
-        ' Any error from fncEdit is swallowed here, so a double click never shows an error.
+        ' Any error from fncEdit is shown to the user here.
         Try
             If Grd.Selected.Rows.Count = 1 Then
                 fncEdit()
             End If
         Catch
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
 #End Region

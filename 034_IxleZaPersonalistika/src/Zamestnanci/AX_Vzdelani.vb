@@ -113,7 +113,7 @@ Public Class AX_Vzdelani
                 fncEdit()
             End If
         Catch ex As Exception
-
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
     Public Sub fncAdd()
