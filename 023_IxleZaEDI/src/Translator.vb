@@ -1156,10 +1156,9 @@ Public Class Translator
                 CType(c, IStandardButton).Appearance.TextTrimming = 9
             End If
 
-            ' Contains is a late-bound call on Tag, so it is made only when Tag is not
-            ' Nothing. Any non-Nothing Tag on a control under the container is treated as a
-            ' string here.
-            If Not c.Tag Is Nothing Then
+            ' Contains is a late-bound call on Tag, so it is made only when Tag is a String.
+            ' A Tag of another type on a control under the container is skipped.
+            If TypeOf c.Tag Is String Then
                 ' The test accepts "<LS:" anywhere in the tag. LocalizedStringByKey, however,
                 ' reads the number only from the start of what remains. A tag with text before
                 ' the key therefore resolves to id 0 and shows the placeholder.

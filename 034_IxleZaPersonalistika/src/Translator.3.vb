@@ -22,7 +22,7 @@ Partial Public Class Translator
 
             ' Only tags containing "<LS:" count as localization keys, and the whole tag is passed
             ' as the key. Other controls keep their text.
-            If control.Tag IsNot Nothing AndAlso CBool(control.Tag.Contains("<LS:")) Then control.Text = LocalizedStringByKey(CStr(control.Tag))
+            If TypeOf control.Tag Is String AndAlso CBool(control.Tag.Contains("<LS:")) Then control.Text = LocalizedStringByKey(CStr(control.Tag))
 
             ' Recursion reaches controls nested in panels or group boxes.
             If control.Controls.Count > 0 Then

@@ -909,9 +909,8 @@ Public Class Translator
 				End If
 
 				' Tag is an Object, so Contains is a late-bound call that works when the Tag holds
-				' a String. A Tag of another type without Contains throws, and the Catch then ends
-				' this container's loop.
-				If ctrl.Tag IsNot Nothing Then
+				' a String. A Tag of another type is skipped.
+				If TypeOf ctrl.Tag Is String Then
 					If ctrl.Tag.Contains("<LS:") Then
 						' The whole Text is replaced, not just the marker part. Any other words in
 						' the Tag either end up in Val or stop the number being read.

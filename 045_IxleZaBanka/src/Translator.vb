@@ -508,9 +508,7 @@ Public Class Translator
         ' The Try covers the whole loop, so the first exception at this level skips every
         ' later sibling and all of their children. A failure inside a nested call is caught by
         ' that call's own Try and stops only that branch. Exceptions that can reach here
-        ' include a Tag that is not a string, because Contains is resolved at run time on the
-        ' Tag object. They also include a key too large for Integer and a language value
-        ' outside the array.
+        ' include a key too large for Integer and a language value outside the array.
         Try
             For Each item As Control In container.Controls
                 ' Trimming is set on every label and button found, whether or not it has a
@@ -518,13 +516,13 @@ Public Class Translator
                 ' instead of running past its bounds.
                 If TypeOf item Is Ixleza.Controls.ILabel Then CType(item, Ixleza.Controls.ILabel).Appearance.TextTrimming = Infragistics.Win.TextTrimming.EllipsisCharacterWithLineLimit
                 If TypeOf item Is IStandardButton Then CType(item, IStandardButton).Appearance.TextTrimming = Infragistics.Win.TextTrimming.EllipsisCharacterWithLineLimit ' Tlačítka mají tři tečky
-                ' The nested If keeps Contains from running on a Nothing Tag. String Contains
+                ' The nested If keeps Contains from running on a Tag that is not a String. String Contains
                 ' is ordinal and case-sensitive, so only an exact "<LS:" marks a control for
                 ' translation; any other tag keeps the designer text. The whole tag is passed
                 ' as the key, so it has to begin with the marker. The result replaces Text
                 ' outright and is not refreshed when the language changes; the container has
                 ' to be translated again.
-                If item.Tag IsNot Nothing Then If item.Tag.Contains("<LS:") Then item.Text = LocalizedStringByKey(item.Tag)
+                If TypeOf item.Tag Is String Then If item.Tag.Contains("<LS:") Then item.Text = LocalizedStringByKey(item.Tag)
                 ' The UserControl itself still gets its trimming and its own tagged Text
                 ' above; only its child controls are left out here. Ordinary containers such
                 ' as panels are walked to any depth.

@@ -88,10 +88,9 @@ Public Class Translator
                 ' they are translated, so long captions are cut instead of wrapping.
                 If TypeOf curControl Is Ixleza.Controls.ILabel Then CType(curControl, Ixleza.Controls.ILabel).Appearance.TextTrimming = Infragistics.Win.TextTrimming.Character
                 If TypeOf curControl Is Ixleza.Controls.IStandardButton Then CType(curControl, Ixleza.Controls.IStandardButton).Appearance.TextTrimming = Infragistics.Win.TextTrimming.Character
-                If Not curControl.Tag Is Nothing Then
+                If TypeOf curControl.Tag Is String Then
 
-                    ' Tag is read late-bound as a string. A tag of another type can throw here and
-                    ' stop the walk.
+                    ' Tag is read late-bound as a string. A tag of another type is skipped.
                     If curControl.Tag.Contains("<LS:") Then curControl.Text = LocalizedStringByKey(curControl.Tag)
                 End If
                 ' UserControls are not descended into, so their children are left untranslated by
