@@ -42,7 +42,8 @@ Public Class FrmClenKomise
 
     Private Function ValidateForm() As Boolean
         If Trim(Me.CboOsoba.Text & "") = "" Then
-            Ixleza.Controls.UI.MsgboxTranslated("Je nutné vyplnit jméno člena komise", Me.CboOsoba.Focus())
+            Ixleza.Controls.UI.MsgboxTranslated("Je nutné vyplnit jméno člena komise")
+            Me.CboOsoba.Focus()
             Return False
         End If
         Return True
