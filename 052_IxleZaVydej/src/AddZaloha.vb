@@ -121,19 +121,22 @@ Public Class AddZaloha
         ' The document check comes first, because the last check looks up links by
         ' AX_Doklad1.IDDoklad.
         If (AX_Doklad1.IDDoklad < 1) Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(860), nmCastkaCizi.Focus)
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(860))
+            nmCastkaCizi.Focus()
             Return False
         End If
 
         ' nmCastka is derived from foreign amount times rate, so a zero in either field fails
         ' here.
         If (Database.cSysnum(nmCastka.Text) = 0) Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(861), nmCastkaCizi.Focus)
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(861))
+            nmCastkaCizi.Focus()
             Return False
         End If
 
         If (Core.DateTime.mdDateTime.IsDateTime(DT_Od.Value & "") = False) Then
-            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(862), DT_Od.Focus)
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(862))
+            DT_Od.Focus()
             Return False
         End If
 
