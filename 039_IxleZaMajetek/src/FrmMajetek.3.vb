@@ -51,7 +51,7 @@ Partial Public Class FrmMajetek
                            "ID_Umisteni=" & CboUmisteni.SelectedItem.DataValue & ", " & _
                            "ID_Stredisko=" & CboStredisko.SelectedItem.DataValue & ", " & _
                            "ID_Nazvoslovi=" & cboNazvoslovi.SelectedItem.DataValue & ", " & _
-                           "ID_OdpisovaSkupina=" & cboOdpisovaSkupina.SelectedItem.DataValue & ", " & _
+                           "ID_OdpisovaSkupina=" & If(cboOdpisovaSkupina.SelectedItem Is Nothing, -1, cboOdpisovaSkupina.SelectedItem.DataValue) & ", " & _
                            "Nazvoslovi='" & Database.CorrectSQLString(NazevNazvoslovi, 50) & "', " & _
                            "Datum_Porizeni=" & Database.cSQLDat(DT_Porizeni.Value) & ", " & _
                            "Datum_Pouzito=" & Database.cSQLDat(DT_Pouziti.Value) & ", " & _
@@ -94,7 +94,7 @@ Partial Public Class FrmMajetek
                          "ID_Umisteni=" & CboUmisteni.SelectedItem.DataValue & ", " & _
                          "ID_Stredisko=" & CboStredisko.SelectedItem.DataValue & ", " & _
                          "ID_Nazvoslovi=" & cboNazvoslovi.SelectedItem.DataValue & ", " & _
-                         "ID_OdpisovaSkupina=" & cboOdpisovaSkupina.SelectedItem.DataValue & ", " & _
+                         "ID_OdpisovaSkupina=" & If(cboOdpisovaSkupina.SelectedItem Is Nothing, -1, cboOdpisovaSkupina.SelectedItem.DataValue) & ", " & _
                          "Nazvoslovi='" & Database.CorrectSQLString(NazevNazvoslovi, 50) & "', " & _
                          "Datum_Porizeni=" & Database.cSQLDat(DT_Porizeni.Value) & ", " & _
                          "Datum_Pouzito=" & Database.cSQLDat(DT_Pouziti.Value) & ", " & _
@@ -141,7 +141,7 @@ Partial Public Class FrmMajetek
     Private Sub NavrhnoutOdpisy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NavrhnoutOdpisy.Click
 
         ' -1 means no depreciation group is selected, and without one no plan can be proposed.
-        If cboOdpisovaSkupina.SelectedItem.DataValue <> -1 Then
+        If cboOdpisovaSkupina.SelectedItem IsNot Nothing AndAlso cboOdpisovaSkupina.SelectedItem.DataValue <> -1 Then
 
 
             ' Existing tax depreciations and their movements are deleted only after the user
