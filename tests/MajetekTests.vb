@@ -36,6 +36,7 @@ Public Class MajetekTests
         Value("DELETE FROM MAJETEK_Likvidace WHERE Poznamka LIKE N'MAJ039%' OR ID IN (SELECT ID_Likvidace FROM MAJETEK WHERE Popis LIKE N'MAJ039%')")
         Value("DELETE FROM MAJETEK_Pohyby WHERE ID_Majetek IN " & Nase)
         Value("DELETE FROM MAJETEK_Odpisy WHERE ID_Majetek IN " & Nase)
+        Value("DELETE FROM MAJETEK_Prideleni WHERE ID_Majetek IN " & Nase)
         Value("DELETE FROM MAJETEK WHERE Popis LIKE N'MAJ039%'")
         Ixleza.Controls.TSaver.ActiveLanguage = Language
     End Sub
@@ -123,6 +124,49 @@ Public Class MajetekTests
             Assert.Contains("Nemáte vybránu odpisovou skupinu!", String.Join(" ", Texty))
             Assert.Equal(0, CInt(Value("SELECT count(*) FROM MAJETEK_Odpisy WHERE ID_Majetek=@ID", Stroj)))
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The card of an asset priced with hellers, saved with its depreciation group cleared: the
+    ''' price stays as it was and the group is saved as none.
+    ''' </summary>
+    <Fact>
+    Public Sub EVIDENCE_MAJETEK_KartaBezSkupinyZachovaCenu()
+        Value("UPDATE MAJETEK SET Cena=9000.5, Cena_Vstupni=9000.5, ID_OdpisovaSkupina=(SELECT ID FROM MAJETEK_OdpisoveSkupiny WHERE Nazev=N'2') WHERE ID=@ID", Stul)
+        Using F = Seznam()
+            Dim Grid = Find(Of UltraGrid)(F, "Grd")
+            Grid.Selected.Rows.Clear()
+            Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CStr(r.Cells("Nazev").Value) = "MAJ039 Stůl").Selected = True
+            Dialogy(Sub() Nastroj(F, "Edit"),
+                    Sub(Karta)
+                        Find(Of UltraComboEditor)(Karta, "cboOdpisovaSkupina").Value = Nothing
+                        Karta.DialogResult = DialogResult.OK
+                    End Sub)
+        End Using
+        Assert.Equal(9000.5, CDbl(Value("SELECT Cena FROM MAJETEK WHERE ID=@ID", Stul)))
+        Assert.Equal(-1, CInt(Value("SELECT ID_OdpisovaSkupina FROM MAJETEK WHERE ID=@ID", Stul)))
+    End Sub
+
+    ''' <summary>The lathe lent to a person and not yet returned: no user is made, and no return date stored.</summary>
+    <Fact>
+    Public Sub EVIDENCE_MAJETEK_PrideleniBezVraceni()
+        Dim Uzivatele = CInt(Value("SELECT count(*) FROM UZIVATELE"))
+        Using F = Seznam()
+            Dim Grid = Find(Of UltraGrid)(F, "Grd")
+            Grid.Selected.Rows.Clear()
+            Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CStr(r.Cells("Nazev").Value) = "MAJ039 Soustruh").Selected = True
+            Dialogy(Sub() Nastroj(F, "Edit"),
+                    Sub(Karta)
+                        Nastroj(Find(Of Majetek_Prideleni)(Karta, "Majetek_Prideleni1"), "Add")
+                        Karta.DialogResult = DialogResult.Cancel
+                    End Sub,
+                    Sub(Prideleni)
+                        Find(Of Control)(Prideleni, "CboOsoba").Text = "Jan Novák"
+                        Klik(Find(Of Control)(Prideleni, "BtnOK"))
+                    End Sub)
+        End Using
+        Assert.Equal(Uzivatele, CInt(Value("SELECT count(*) FROM UZIVATELE")))
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM MAJETEK_Prideleni WHERE ID_Majetek=@ID AND Osoba=N'Jan Novák' AND DatumVraceno IS NULL", Stroj)))
     End Sub
 
     <Fact>
