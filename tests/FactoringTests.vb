@@ -77,6 +77,20 @@ Public Class FactoringTests
         Assert.Equal(3500.0, Moje().Sum(Function(r) CDbl(r.Cells("Zbyva_Uhradit").Value)))
     End Sub
 
+    ''' <summary>The find bar's amount range 2000 to 3000 lists the factoring of 2500 only.</summary>
+    <Fact>
+    Public Sub SeznamFactoringuPodleCastky()
+        Dim f = Seznam()
+        Dim Grid = Find(Of UltraGrid)(f, "Grd")
+        Dim Moje = Function() Grid.Rows.Cast(Of UltraGridRow).Where(Function(r) CStr(r.Cells("Nazev_Firmy").Value & "") = "Factor 037").Select(Function(r) CStr(r.Cells("Cislo_Dokladu").Value)).ToList
+        WaitFor(Function() Moje().Count = 2)
+        Dim Hledat = Find(Of Core.AXFindBar)(f, "AxFindBar1")
+        Hledat.FilterValue = True : Hledat.FilterValueFrom = 2000 : Hledat.FilterValueTo = 3000
+        Find(Of IxleZa.Factoring.Factoring_Seznam)(f, "Factoring_Seznam1").Nacist()
+        Assert.Equal({"FAC037-2"}, Moje())
+        Assert.Empty(Shown)
+    End Sub
+
     <Fact>
     Public Sub NovyFactoringBezFirmySeNeulozi()
         Dim f = Seznam()
