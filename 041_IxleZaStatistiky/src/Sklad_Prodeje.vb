@@ -670,41 +670,13 @@ Public Class Sklad_Prodeje
             If Grd.Selected.Rows.Count > 0 Then
                 ' Appending "" turns a DBNull cell into an empty string, and Val of that is 0. A
                 ' missing ID therefore disables the tool.
-                If Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Karta podproduktu").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Karta podproduktu").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Karta podproduktu").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
+                UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0)
             Else
                 UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
                 UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = False

@@ -475,62 +475,20 @@ Public Class dodavatele_Nakupy
 
                 ' Appending "" turns a DBNull cell into "", and Val("") is 0, so a missing ID
                 ' counts the same as 0.
-                If Val(Me.Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
+                Me.UltraToolbarsManager1.Tools.Item("Open_AK").SharedProps.Enabled = (Val(Me.Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0)
 
-                    Me.UltraToolbarsManager1.Tools.Item("Open_AK").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools.Item("Open_AK").SharedProps.Enabled = False
+                Me.UltraToolbarsManager1.Tools.Item("Výdejka").SharedProps.Enabled = (Val(Me.Grd.Selected.Rows(0).Cells("ID_Prijemka").Value & "") > 0)
 
-                End If
+                Me.UltraToolbarsManager1.Tools.Item("Vydaný doklad").SharedProps.Enabled = (Val(Me.Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0)
 
-                If Val(Me.Grd.Selected.Rows(0).Cells("ID_Prijemka").Value & "") > 0 Then
-
-                    Me.UltraToolbarsManager1.Tools.Item("Výdejka").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools.Item("Výdejka").SharedProps.Enabled = False
-
-                End If
-
-                If Val(Me.Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0 Then
-
-                    Me.UltraToolbarsManager1.Tools.Item("Vydaný doklad").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools.Item("Vydaný doklad").SharedProps.Enabled = False
-
-                End If
-
-                If Val(Me.Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
-
-                    Me.UltraToolbarsManager1.Tools.Item("Karta produktu").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools.Item("Karta produktu").SharedProps.Enabled = False
-
-                End If
+                Me.UltraToolbarsManager1.Tools.Item("Karta produktu").SharedProps.Enabled = (Val(Me.Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
 
 
-                If Val(Me.Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0 Then
+                Me.UltraToolbarsManager1.Tools.Item("Karta podproduktu").SharedProps.Enabled = (Val(Me.Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0)
 
-                    Me.UltraToolbarsManager1.Tools.Item("Karta podproduktu").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools.Item("Karta podproduktu").SharedProps.Enabled = False
+                Me.UltraToolbarsManager1.Tools.Item("Skladová karta").SharedProps.Enabled = (Val(Me.Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
 
-                End If
-
-                If Val(Me.Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
-
-                    Me.UltraToolbarsManager1.Tools.Item("Skladová karta").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools.Item("Skladová karta").SharedProps.Enabled = False
-
-                End If
-
-                If Val(Me.Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0 Then
-
-                    Me.UltraToolbarsManager1.Tools.Item("Skladová podkarta").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools.Item("Skladová podkarta").SharedProps.Enabled = False
-
-                End If
+                Me.UltraToolbarsManager1.Tools.Item("Skladová podkarta").SharedProps.Enabled = (Val(Me.Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0)
 
             Else
 

@@ -276,35 +276,15 @@ Public Class sklad_Nakupy_Sluzby
             If Grd.Selected.Rows.Count > 0 Then
                 ' Appending "" turns a DBNull cell into text so Val does not throw, and a null ID
                 ' reads as 0, which disables the tool.
-                If Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0)
 
-                If Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("PrijatyDoklad").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("PrijatyDoklad").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("PrijatyDoklad").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0)
 
-                If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("KartaProduktu").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("KartaProduktu").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("KartaProduktu").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
 
-                If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
 
-                If Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0)
             Else
                 UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
                 UltraToolbarsManager1.Tools("PrijatyDoklad").SharedProps.Enabled = False

@@ -340,52 +340,24 @@ Public Class sklad_Prodeje_Sluzby
             If Grd.Selected.Rows.Count > 0 Then
                 ' Appending "" turns DBNull into an empty string, and Val("") gives 0. A missing
                 ' ID therefore disables the tool instead of throwing.
-                If Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0)
 
-                If Val(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value & "") > 0)
 
                 '...pokud existuje ID dokladu, zobraz ho
-                If Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0)
 
                 '...položky produktu
                 '...pokud existuje ID produktu, zobraz ho
-                If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
                 '...pokud existuje ID podproduktu, zobraz ho
-                If Val(Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Karta podproduktu").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Karta podproduktu").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("Karta podproduktu").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0)
 
                 '...polozky skladu
                 '...pokud existuje ID skladove karty, zobraz ho
-                If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
                 '...pokud existuje ID skladove podkarty, zobraz ho
-                If Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = True
-                Else
-                    UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = False
-                End If
+                UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0)
             Else
                 UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
                 UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = False

@@ -519,41 +519,13 @@ Public Class sklad_Vydeje
     Private Sub SetTlacitka()
         Try
             If Grd.Selected.Rows.Count > 0 Then
-                If Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
-                    Me.UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value & "") > 0 Then
-                    Me.UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0 Then
-                    Me.UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
-                    Me.UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0 Then
-                    Me.UltraToolbarsManager1.Tools("Karta_podproduktu").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools("Karta_podproduktu").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0 Then
-                    Me.UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = False
-                End If
-                If Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0 Then
-                    Me.UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = True
-                Else
-                    Me.UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = False
-                End If
+                Me.UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0)
+                Me.UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Vydejka").Value & "") > 0)
+                Me.UltraToolbarsManager1.Tools("Vydaný doklad").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0)
+                Me.UltraToolbarsManager1.Tools("Karta produktu").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
+                Me.UltraToolbarsManager1.Tools("Karta_podproduktu").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Podprodukt").Value & "") > 0)
+                Me.UltraToolbarsManager1.Tools("Skladová karta").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_Produkt").Value & "") > 0)
+                Me.UltraToolbarsManager1.Tools("Skladová podkarta").SharedProps.Enabled = (Val(Grd.Selected.Rows(0).Cells("ID_SkladKarta").Value & "") > 0)
             Else
                 Me.UltraToolbarsManager1.Tools("Open_AK").SharedProps.Enabled = False
                 Me.UltraToolbarsManager1.Tools("Výdejka").SharedProps.Enabled = False
