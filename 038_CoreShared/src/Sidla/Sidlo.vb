@@ -85,13 +85,9 @@ Public Class Sidlo
                         .SpisZnacka3 = ""
                         .SpisZnacka4 = ""
                     End If
-                    ' An exception anywhere above skips this Close; the Catch below closes the
-                    ' reader and its connection and passes the exception on.
-                    Database.Close(rd, cmd)
                 End With
-            Catch
+            Finally
                 Database.Close(rd, cmd)
-                Throw
             End Try
             Return retAdr
         End Get
@@ -176,11 +172,9 @@ Public Class Sidlo
                         .AdrWww = ""
                         .AdrIDStat = -1
                     End If
-                    Database.Close(rd, cmd)
                 End With
-            Catch ex As Exception
+            Finally
                 Database.Close(rd, cmd)
-                Throw
             End Try
             Return retAdr
         End Get
