@@ -633,8 +633,9 @@ Public Class Yearbook
         'Počet svátků které budou načtený
         d = New SqlDataAdapter("SELECT * FROM KALENDAR_Svatky WHERE Rok = " & Year & " AND Datum IS NOT NULL ORDER BY Mesic, Den", Database.Connection)
 
-        ' Any failure here is reported in a message box. The year is then built without holidays, or with only the
-        ' rows read before the error. Unread slots keep Year 0 and never match _year.
+        ' Any failure here is reported in a message box. The year is then built without holidays,
+        ' or with only the rows read before the error. Unread slots keep Year 0 and never match
+        ' _year.
         Try
             ds = New DataSet
             'Načtení svátků z databáze

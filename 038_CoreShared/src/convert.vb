@@ -4,9 +4,8 @@ Public Class Convert
         Dim res As Double
         Try
             ' Underscores and spaces are dropped. The first try turns commas into the current
-            ' culture's decimal separator and the
-            ' second turns dots into commas, so whichever separator the current culture expects
-            ' can parse. Text that parses neither way gives 0.
+            ' culture's decimal separator and the second turns dots into commas, so whichever
+            ' separator the current culture expects can parse. Text that parses neither way gives 0.
             res = CDbl(Replace(Replace(Replace(cNum, "_", ""), " ", ""), ",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
         Catch
             Try
