@@ -55,6 +55,12 @@ Public Class MajetekTests
         Return F
     End Function
 
+    ''' <summary>Selects the one row of the list with this name.</summary>
+    Private Shared Sub Vyber(Grid As UltraGrid, Nazev As String)
+        Grid.Selected.Rows.Clear()
+        Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CStr(r.Cells("Nazev").Value) = Nazev).Selected = True
+    End Sub
+
     Private Shared Function Nazvy(Grid As UltraGrid) As List(Of String)
         Return Grid.Rows.Cast(Of UltraGridRow).Select(Function(r) CStr(r.Cells("Nazev").Value & "")).ToList
     End Function
@@ -87,8 +93,7 @@ Public Class MajetekTests
             Dim Grid = Find(Of UltraGrid)(F, "Grd")
             Cekej(Function() Nazvy(Grid).Contains("MAJ039 Lis"))
             ' The plan is proposed on the saved asset's card, from its entry price.
-            Grid.Selected.Rows.Clear()
-            Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CStr(r.Cells("Nazev").Value) = "MAJ039 Lis").Selected = True
+            Vyber(Grid, "MAJ039 Lis")
             Dialogy(Sub() Nastroj(F, "Edit"),
                     Sub(Karta)
                         Nastroj(Find(Of Majetek_Pohyby)(Karta, "Majetek_Pohyby1"), "Add")
@@ -113,8 +118,7 @@ Public Class MajetekTests
     Public Sub EVIDENCE_MAJETEK_BezOdpisoveSkupinyNicNenavrhne()
         Using F = Seznam()
             Dim Grid = Find(Of UltraGrid)(F, "Grd")
-            Grid.Selected.Rows.Clear()
-            Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CStr(r.Cells("Nazev").Value) = "MAJ039 Soustruh").Selected = True
+            Vyber(Grid, "MAJ039 Soustruh")
             Dim Texty = Dialogy(Sub() Nastroj(F, "Edit"),
                                 Sub(Karta)
                                     Navrhnout(Karta, -1)
@@ -135,8 +139,7 @@ Public Class MajetekTests
         Value("UPDATE MAJETEK SET Cena=9000.5, Cena_Vstupni=9000.5, ID_OdpisovaSkupina=(SELECT ID FROM MAJETEK_OdpisoveSkupiny WHERE Nazev=N'2') WHERE ID=@ID", Stul)
         Using F = Seznam()
             Dim Grid = Find(Of UltraGrid)(F, "Grd")
-            Grid.Selected.Rows.Clear()
-            Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CStr(r.Cells("Nazev").Value) = "MAJ039 Stůl").Selected = True
+            Vyber(Grid, "MAJ039 Stůl")
             Dialogy(Sub() Nastroj(F, "Edit"),
                     Sub(Karta)
                         Find(Of UltraComboEditor)(Karta, "cboOdpisovaSkupina").Value = Nothing
@@ -153,8 +156,7 @@ Public Class MajetekTests
         Dim Uzivatele = CInt(Value("SELECT count(*) FROM UZIVATELE"))
         Using F = Seznam()
             Dim Grid = Find(Of UltraGrid)(F, "Grd")
-            Grid.Selected.Rows.Clear()
-            Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CStr(r.Cells("Nazev").Value) = "MAJ039 Soustruh").Selected = True
+            Vyber(Grid, "MAJ039 Soustruh")
             Dialogy(Sub() Nastroj(F, "Edit"),
                     Sub(Karta)
                         Nastroj(Find(Of Majetek_Prideleni)(Karta, "Majetek_Prideleni1"), "Add")
