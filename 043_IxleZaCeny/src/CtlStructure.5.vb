@@ -48,7 +48,8 @@ Partial Public Class ctlStructure
                 Dim iIDSkupinaTyp As UrovenSkladu = CType(-1, UrovenSkladu)
                 ' The tree level sets the scope. Level 0 is the supplier node with type -1,
                 ' and levels 1 to 3 are group levels. Any deeper level keeps ID -1 and type
-                ' -1. A node must be selected, because SelectedNodes(0) is read directly.
+                ' -1. Without a selected node the tool does nothing.
+                If treeStructure.SelectedNodes.Count = 0 Then Exit Sub
                 Select Case treeStructure.SelectedNodes(0).Level
                     Case 0 'Dodavatel
                         ' Val(Key + "") gives 0 for a Nothing key and reads only the leading
@@ -72,6 +73,7 @@ Partial Public Class ctlStructure
             Case "Prepocet"
                 Dim iIDSkupinaProPrepocet As Integer = -1
                 Dim iIDSkupinaTypProPrepocet As UrovenSkladu = CType(-1, UrovenSkladu)
+                If treeStructure.SelectedNodes.Count = 0 Then Exit Sub
                 Select Case treeStructure.SelectedNodes(0).Level
                     Case 0 'Dodavatel
                         iIDSkupinaProPrepocet = Val(treeStructure.SelectedNodes(0).Key + "")
@@ -91,14 +93,17 @@ Partial Public Class ctlStructure
                 If Me.iIDDodavatel > 0 Then
                     Dim fm As New FrmGeneratorCenDodavatel(Me.iIDDodavatel, iIDSkupinaTypProPrepocet, iIDSkupinaProPrepocet, CInt(cboRegionlaniCenik.SelectedItem.DataValue))
                     fm.ShowDialog()
+                    fm.Dispose()
                 Else
                     Dim fm As New FDCreateEndPrices(Me.iIDDodavatel, iIDSkupinaTypProPrepocet, iIDSkupinaProPrepocet, CInt(cboRegionlaniCenik.SelectedItem.DataValue))
                     fm.ShowDialog()
+                    fm.Dispose()
                 End If
 
             Case "GenerateRefPrices"
                 Dim iIDSkupin As Integer = -1
                 Dim iIDSkupinTyp As UrovenSkladu = CType(-1, UrovenSkladu)
+                If treeStructure.SelectedNodes.Count = 0 Then Exit Sub
                 Select Case treeStructure.SelectedNodes(0).Level
                     Case 0 'Dodavatel
                         iIDSkupin = Val(treeStructure.SelectedNodes(0).Key + "")
@@ -130,14 +135,16 @@ Partial Public Class ctlStructure
                                 If Core.NETCore.Ceny.Tools.SavePolicyBackup("(Automated backup)") = True Then 'udělat backup
                                     ClearMarze()
                                     InitControl()
+                                    RaiseEvent OnSettingChanged(Me.iIDDodavatel)
                                 End If
 
                             Case MsgBoxResult.No
                                 ClearMarze()
                                 InitControl()
+                                RaiseEvent OnSettingChanged(Me.iIDDodavatel)
                             ' Cancel leaves without raising OnSettingChanged. Declining the
-                            ' first prompt, or not being supervisor, still reaches the
-                            ' RaiseEvent below.
+                            ' first prompt, or not being supervisor, does not raise it
+                            ' either.
                             Case MsgBoxResult.Cancel
                                 Exit Sub
                         End Select
@@ -145,7 +152,6 @@ Partial Public Class ctlStructure
                 Else
                     Ixleza.Controls.UI.MsgboxTranslated("Smazání všech nastavených marží může provádět pouze SUPERVISOR.", MsgBoxStyle.Information, Nothing, "")
                 End If
-                RaiseEvent OnSettingChanged(Me.iIDDodavatel)
             Case "ClearAll"
                 If CurrentConnection.mdCurrent.User.IsSupervisor Then
                     If Ixleza.Controls.UI.MsgboxTranslated("Opravdu chcete smazat všechny nastavené marže?", MsgBoxStyle.OkCancel, Nothing, "") = MsgBoxResult.Ok Then
@@ -177,9 +183,11 @@ Partial Public Class ctlStructure
                 If Me.iIDDodavatel > 0 Then
                     Dim fi As New ImportMOCProdukty(CInt(cboRegionlaniCenik.SelectedItem.DataValue), Me.iIDDodavatel)
                     fi.ShowDialog()
+                    fi.Dispose()
                 Else
                     Dim fi As New ImportMOCSkupiny(CInt(cboRegionlaniCenik.SelectedItem.DataValue))
                     fi.ShowDialog()
+                    fi.Dispose()
                 End If
             Case "ImportNC"
                 ' With a supplier set, the supplier's price list is imported. Otherwise
@@ -187,9 +195,11 @@ Partial Public Class ctlStructure
                 If Me.iIDDodavatel > 0 Then
                     Dim fi As New ImportCenik(Me.iIDDodavatel)
                     fi.ShowDialog()
+                    fi.Dispose()
                 Else
                     Dim fi As New ImportNCSkupiny(CInt(cboRegionlaniCenik.SelectedItem.DataValue))
                     fi.ShowDialog()
+                    fi.Dispose()
                 End If
             Case "Export_NC_SC"
                 If Me.iIDDodavatel <= 0 Then
@@ -199,10 +209,12 @@ Partial Public Class ctlStructure
                 If Me.iIDDodavatel > 0 Then
                     Dim IP As New FrmImportCen(Me.iIDDodavatel)
                     IP.ShowDialog()
+                    IP.Dispose()
                 Else
                     ' -1 is passed when no supplier is set.
                     Dim IP As New FrmImportCen(-1)
                     IP.ShowDialog()
+                    IP.Dispose()
                 End If
         End Select
     End Sub
