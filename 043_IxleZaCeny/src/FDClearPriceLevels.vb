@@ -119,6 +119,7 @@ Public Class FDClearPriceLevels
 
         Catch ex As Exception
             ' Exceptions are not rethrown. The run is marked cancelled with result "0".
+            ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
             e.Result = "0"
             e.Cancel = True
         Finally
@@ -129,6 +130,7 @@ Public Class FDClearPriceLevels
     End Sub
 
     Private Sub BGLoader_JustDoWorkCompleted(ByVal Result As Object, ByVal Canceled As Boolean) Handles BGLoader.JustDoWorkCompleted
+        If Canceled Then Exit Sub
         Ixleza.Controls.UI.MsgboxTranslated("Výpočet je dokončen.", MsgBoxStyle.Information, Nothing, "")
     End Sub
 
