@@ -86,6 +86,7 @@ Public Class FDCreateEndPrices
             iIDSupplier = IDSuplier
             Me.lblOmezeni.Text = "<bez omezení>"
             Core.NETCore.PriceAreas.UI.FillListOfPriceAreas(Me.cboRegionalniCenik, IDArea)
+            WorldRegions.UI.FillListOfCurrenciesPrice(cboMena, -1)
         Catch f As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(f, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
@@ -155,8 +156,9 @@ Public Class FDCreateEndPrices
 
 
         Catch f As Exception
-            ' Any failure ends the run with result "0" and marks it cancelled. No error is shown
-            ' to the user here.
+            ' Any failure ends the run with result "0" and marks it cancelled. The error is passed
+            ' to the error handler.
+            NETCore.UI.ErrorHandler.HandleErr(f, System.Reflection.MethodInfo.GetCurrentMethod())
             e.Result = "0"
             e.Cancel = True
         Finally
@@ -168,8 +170,8 @@ Public Class FDCreateEndPrices
     ''' Background work completed
     ''' </summary>
     Private Sub BGLoader_JustDoWorkCompleted(Result As Object, Canceled As Boolean) Handles BGLoader.JustDoWorkCompleted
-        ' Result and Canceled are not checked, so this message also appears after a failed or
-        ' cancelled run.
+        ' The message appears only after a run that was neither cancelled nor failed.
+        If Canceled OrElse "0".Equals(Result) Then Exit Sub
         Ixleza.Controls.UI.MsgboxTranslated("Výpočet je dokončen.", MsgBoxStyle.Information, Nothing, "")
     End Sub
 
