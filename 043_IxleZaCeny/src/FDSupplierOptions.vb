@@ -47,7 +47,9 @@ Public Class FDSupplierOptions
 
         ' The "none" entry saves -1. The supplier and both discount choices are saved even while
         ' their controls are disabled.
-        Core.Shared.NETCore.Ceny.Prodejni.Zakaznika.IDRidiciDodavatel(iIDSupplier) = CboRidiciDodavatel.SelectedItem.DataValue
+        If CboRidiciDodavatel.SelectedItem IsNot Nothing Then
+            Core.Shared.NETCore.Ceny.Prodejni.Zakaznika.IDRidiciDodavatel(iIDSupplier) = CboRidiciDodavatel.SelectedItem.DataValue
+        End If
 
 
     End Sub
@@ -81,16 +83,19 @@ Public Class FDSupplierOptions
 
             dr = cmd.ExecuteReader
 
-            While dr.Read
+            Try
+                While dr.Read
 
-                ' Appending "" turns a NULL name into an empty string before Trim.
-                CboRidiciDodavatel.Items.Add(dr.Item("ID"), Trim(dr.Item("Nazev") & ""))
+                    ' Appending "" turns a NULL name into an empty string before Trim.
+                    CboRidiciDodavatel.Items.Add(dr.Item("ID"), Trim(dr.Item("Nazev") & ""))
 
-            End While
+                End While
 
 
-            ' The reader is closed before the selection loop, which only reads combo items.
-            Core.NETCore.Database.Close(dr, cmd)
+            Finally
+                ' The reader is closed before the selection loop, which only reads combo items.
+                Core.NETCore.Database.Close(dr, cmd)
+            End Try
 
             For i = 0 To CboRidiciDodavatel.Items.Count - 1
 
