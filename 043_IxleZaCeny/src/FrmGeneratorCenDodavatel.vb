@@ -170,6 +170,8 @@ Public Class FrmGeneratorCenDodavatel
 
     Private WithEvents BGLoader As LocalProcess
 
+    Private bChyba As Boolean = False
+
     Private Sub BGLoader_AsyncOperationBegin() Handles BGLoader.AsyncOperationBegin
         Me.BtnOK.Enabled = False
         Me.BtnCancel.Enabled = False
@@ -183,6 +185,7 @@ Public Class FrmGeneratorCenDodavatel
     Private Sub BGLoader_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BGLoader.DoWork
         ' Reporting 0 shows the progress overlay. The Finally block reports 100 to hide it, and
         ' that also runs on Exit Sub after a cancel and on an exception.
+        bChyba = False
         BGLoader.DoWorkReportProgress(0)
 
         Try
@@ -247,13 +250,15 @@ Public Class FrmGeneratorCenDodavatel
             End If
 
         Catch ex As Exception
-
+            bChyba = True
+            HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
             BGLoader.DoWorkReportProgress(100)
         End Try
     End Sub
 
     Private Sub BGLoader_JustDoWorkCompleted(Result As Object, Canceled As Boolean) Handles BGLoader.JustDoWorkCompleted
+        If Canceled OrElse bChyba Then Exit Sub
         MsgboxTranslated("Výpočet je dokončen.", MsgBoxStyle.Information, Nothing, "")
     End Sub
 
@@ -323,10 +328,10 @@ Public Class FrmGeneratorCenDodavatel
 
     End Sub
 
-    Private Sub chkNavrhnoutMOC_CheckedChanged(sender As Object, e As EventArgs) Handles chkNavrhnoutMOC.CheckedChanged
-        ' chkResetPrices is enabled by this box, but DoWork applies it only when
-        ' chkAktualizovatCenik is also checked.
-        If Me.chkNavrhnoutMOC.Checked = True Then
+    Private Sub chkAktualizovatCenik_CheckedChanged(sender As Object, e As EventArgs) Handles chkAktualizovatCenik.CheckedChanged
+        ' chkResetPrices is enabled by chkAktualizovatCenik, since DoWork applies it only when
+        ' chkAktualizovatCenik is checked.
+        If Me.chkAktualizovatCenik.Checked = True Then
             Me.chkResetPrices.Enabled = True
         Else
             Me.chkResetPrices.Enabled = False
