@@ -163,6 +163,7 @@ Public Class FrmImportCen
     End Function
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnControl.Click
+        Dim bChyba As Boolean = False
         Try
             If Not ValidateImport() Then Exit Sub
 
@@ -190,17 +191,17 @@ Public Class FrmImportCen
                 sCisloSkupiny = Trim(CtlDataSource1.Data.Item(cbo_CisloSkupiny.SelectedItem.DisplayText) & "") 'nalezeno ID skupiny z ctrl.
                 sZnacka = Trim(CtlDataSource1.Data.Item(cbo_Vyrobce.SelectedItem.DisplayText) & "")
                 iIDSkupiny = Skupina.GetID(sCisloSkupiny, sZnacka)
+                iIDProduktu = iIDSkupiny
                 If iIDDodavatel > 0 Then
                     iIDProduktu = Produkt.GetID(iIDSkupiny, iIDDodavatel, True)
-                    ' With a supplier, the product ID of that group and supplier replaces the
-                    ' group ID. Every later call in this record (lock check, price, discount, lock
-                    ' stamp) then gets the product ID, and a result of 0 or less skips the record.
-                    iIDSkupiny = iIDProduktu
+                    ' With a supplier, the product ID of that group and supplier is used for the
+                    ' price and discount writes, while the lock check and lock stamps keep the
+                    ' group ID. A result of 0 or less skips the record.
                 End If
 
                 ' A locked record is skipped unless overwrite is checked. Because Or does not
                 ' short-circuit, ZamekMOC is read even when the box is checked.
-                If iIDSkupiny > 0 AndAlso ((chkPrepsatZamcene.Checked = True) Or (Skupina.ZamekMOC(iIDSkupiny) = False)) Then 'nalezena pritomnost skupiny
+                If iIDProduktu > 0 AndAlso ((chkPrepsatZamcene.Checked = True) Or (Skupina.ZamekMOC(iIDSkupiny) = False)) Then 'nalezena pritomnost skupiny
 
                     For i = 0 To Grd.Rows.Count - 1
                         If Trim(Grd.Rows(i).Cells("Editor").Text & "") <> "" Then   'nejsou-li prazdne dimenzne tak importuj
@@ -213,12 +214,12 @@ Public Class FrmImportCen
                             ' levels that got a value.
                             If dCena > 0 Then
                                 If optSleva.Checked Then
-                                    Produktove.ProdejniCena_RabatProcenta(iIDSkupiny, iIDHladiny, CInt(cboRegionalniCenik.SelectedItem.DataValue), CInt(cboMena.SelectedItem.DataValue)) = dCena + dAddProcenta
+                                    Produktove.ProdejniCena_RabatProcenta(iIDProduktu, iIDHladiny, CInt(cboRegionalniCenik.SelectedItem.DataValue), CInt(cboMena.SelectedItem.DataValue)) = dCena + dAddProcenta
                                 ElseIf optCena.Checked Then
                                     ' Price mode scales the source value by the adjustment, e.g.
                                     ' 200 with +10 gives 200 * 1.10 = 220. Discount mode adds it
                                     ' instead, e.g. 15 with +2 gives 17.
-                                    Produktove.ProdejniCena(iIDSkupiny, iIDHladiny, CInt(cboRegionalniCenik.SelectedItem.DataValue), CInt(cboMena.SelectedItem.DataValue)) = dCena * (1 + (dAddProcenta / 100))
+                                    Produktove.ProdejniCena(iIDProduktu, iIDHladiny, CInt(cboRegionalniCenik.SelectedItem.DataValue), CInt(cboMena.SelectedItem.DataValue)) = dCena * (1 + (dAddProcenta / 100))
                                 End If
 
                                 If chkZamknout.Checked = True Then
@@ -236,14 +237,16 @@ Public Class FrmImportCen
                 iItem = iItem + 1
             End While
         Catch ex As Exception
+            bChyba = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
-        ' These steps run after a finished, stopped or failed import alike. The dialog always
-        ' reports "Hotovo." and closes with OK.
+        ' These steps run after a finished, stopped or failed import alike. Only a finished or
+        ' stopped import reports "Hotovo." and closes with OK.
         Started = False
         Stopped = False
         SetTlacitka()
         SetProgress()
+        If bChyba Then Exit Sub
         Ixleza.Controls.UI.MsgboxTranslated("Hotovo.", MsgBoxStyle.Information, Nothing, "")
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
