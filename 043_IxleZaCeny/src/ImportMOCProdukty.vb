@@ -84,10 +84,11 @@ Public Class ImportMOCProdukty
     ''' is the only way a Stop click is seen while the import is running.
     ''' </summary>
     Private Sub StartTHR()
+        Dim IDImport As Integer = 0
         Try
             ' Every row of the difference table is keyed by this session ID. The same ID is later
             ' passed to cleanup and EndSession, so it must stay the one returned here.
-            Dim IDImport As Integer = Import.ImportSessions.CreateSession("Import skupin produktů (zrychlený)", "", CtlDataSource1.File)
+            IDImport = Import.ImportSessions.CreateSession("Import skupin produktů (zrychlený)", "", CtlDataSource1.File)
 
             txtResults.Text = ""
             txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & vbNewLine & "Zahájení importu číslo: " & IDImport & vbNewLine)
@@ -123,6 +124,7 @@ Public Class ImportMOCProdukty
                 If Stopped Then
                     Stopped = False
                     Started = False
+                    CtlDataSource1.Close()
                     GoTo Konec
                 End If
                 ' Cells are looked up by the combo's DisplayText, which holds the column name.
@@ -287,6 +289,12 @@ Konec:
 
         Catch ex As Exception
             UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
+            CtlDataSource1.Close()
+            If IDImport <> 0 Then Import.ImportSessions.EndSession(IDImport, txtResults.Text)
         Finally
             ' Runs after success, after a stop and after an error. The -1 here is not a session
             ' ID.
