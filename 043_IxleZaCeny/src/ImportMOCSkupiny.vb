@@ -123,13 +123,17 @@ Public Class ImportMOCSkupiny
     ''' </summary>
     Private Sub StartTHR()
 
+        Dim IDSession As Integer 'ID importu
+        Dim SessionActive As Boolean = False
+        Dim ZdrojOtevren As Boolean = False
+
         Try
 
-            Dim IDSession As Integer 'ID importu
             Dim CisloSkupiny As String
             Dim Vyrobce As String
 
             IDSession = Import.ImportSessions.CreateSession("Import skupin produktů (zrychlený)", "", CtlDataSource1.File)
+            SessionActive = True
 
             txtResults.Text = ""
             txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & vbNewLine & "Zahájení importu číslo: " & IDSession & vbNewLine)
@@ -157,6 +161,7 @@ Public Class ImportMOCSkupiny
             Dim i As Integer = 0
 
             CtlDataSource1.Reopen()
+            ZdrojOtevren = True
             tbImport.Tabs(1).Selected = True
 
             txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " : Zahájen import diferenční databáze" & vbNewLine)
@@ -191,6 +196,7 @@ Public Class ImportMOCSkupiny
             End While
 
             CtlDataSource1.Close()
+            ZdrojOtevren = False
 
             txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " : Ukončen import diferenční databáze" & vbNewLine)
             Application.DoEvents()
@@ -232,7 +238,7 @@ Public Class ImportMOCSkupiny
             'Uzamknout cenove nastaveni
             If Me.chkZamknout.Checked Then
                 SetProgress(Krok, 9, "Uzamčení cenových nastavení...")
-                Import.Skupiny.SetPriceLockByImportDifferentialDatabase(IDSession, True, Me.chkPrepsatZamcene.Checked)
+                Result = Import.Skupiny.SetPriceLockByImportDifferentialDatabase(IDSession, True, Me.chkPrepsatZamcene.Checked)
                 txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " : Uzamčení cenových nastavení: " & IIf(Result.OK, "...OK ", "Chyba: " & Result.ErrText) & vbNewLine)
                 Application.DoEvents()
                 txtResults.AppendText("---------------------------------------------------------------------" & vbNewLine)
@@ -262,6 +268,7 @@ Konec:
 
             'ukoncit import
             Import.ImportSessions.EndSession(IDSession, txtResults.Text)
+            SessionActive = False
             ' EndSession has already stored txtResults.Text, so lines appended from here are not
             ' in the saved log.
             txtResults.AppendText("---------------------------------------------------------------------" & vbNewLine)
@@ -282,9 +289,23 @@ Konec:
             BtnStart.Enabled = False
 
         Catch ex As Exception
+            Me.Started = False
+            Me.Stopped = False
+            SetProgress()
+            SetTlacitka()
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            If SessionActive Then
+                Try
+                    Import.DifferencialDatabase.ClearDifferentialDatabase(IDSession)
+                    Import.ImportSessions.EndSession(IDSession, txtResults.Text)
+                Catch ex2 As Exception
+                    NETCore.UI.ErrorHandler.HandleErr(ex2, System.Reflection.MethodBase.GetCurrentMethod)
+                End Try
+            End If
             Exit Sub
         Finally
+
+            If ZdrojOtevren Then CtlDataSource1.Close()
 
             'vyčistit
             Import.DifferencialDatabase.ClearDifferentialDatabase(-1)
