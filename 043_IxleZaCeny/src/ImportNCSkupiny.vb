@@ -100,11 +100,14 @@ Public Class ImportNCSkupiny
     Private Sub StartTHR()
         Dim newCena As Double
         Dim PocetProvedenychZaznamu As Integer
+        Dim IDimportSession As Integer
+        Dim SessionOpen As Boolean = False
 
         Try
             ' The session ID keys every later step: the staged rows, the differential database,
             ' the export and the clean-up.
-            Dim IDimportSession As Integer = ImportSessions.CreateSession("Import skupin produktů (zrychlený)", "", Me.CtlDataSource1.File)
+            IDimportSession = ImportSessions.CreateSession("Import skupin produktů (zrychlený)", "", Me.CtlDataSource1.File)
+            SessionOpen = True
 
             Me.txtResults.Text = ""
             Me.txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & vbCrLf & "Zahájení importu číslo: " & IDimportSession & vbCrLf)
@@ -146,6 +149,7 @@ Public Class ImportNCSkupiny
                 If Me.Stopped Then
                     Me.Stopped = False
                     Me.Started = False
+                    Me.CtlDataSource1.Close()
                     GoTo Konec
                 End If
 
@@ -222,8 +226,8 @@ Public Class ImportNCSkupiny
             Me.SetProgress(Max, 14, "Export rozdílové databáze...")
             If Me.chkExportDiff.Checked Then DifferencialDatabase.ExportDifferentialDatabase(IDimportSession)
 
-' Reached both after a normal run and after Stop. Only an exception skips the clean-up and
-' EndSession below.
+' Reached both after a normal run and after Stop. After an exception the Catch below ends the
+' session instead.
 Konec:
 
             'SMAZANI DIFERENCNI DATABAZE
@@ -237,6 +241,7 @@ Konec:
             ' The log stored with the session is the text up to here. Lines appended after this
             ' call stay only in the form.
             ImportSessions.EndSession(IDimportSession, Me.txtResults.Text)
+            SessionOpen = False
             Me.txtResults.AppendText("---------------------------------------------------------------------" & vbCrLf)
             Application.DoEvents()
 
@@ -254,6 +259,12 @@ Konec:
             Me.BtnStart.Enabled = False
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, GetCurrentMethod)
+            Me.Started = False
+            Me.Stopped = False
+            Me.SetProgress()
+            Me.SetTlacitka()
+            Me.CtlDataSource1.Close()
+            If SessionOpen Then ImportSessions.EndSession(IDimportSession, Me.txtResults.Text)
         Finally
             ' Runs on success and after an exception alike.
             DifferencialDatabase.ClearDifferentialDatabase(-1)
