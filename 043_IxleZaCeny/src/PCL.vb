@@ -14,16 +14,19 @@ Public Class PCL
         Dim mdi As New frmRCRules()
         ' ShowDialog blocks the caller until the dialog closes.
         mdi.ShowDialog()
+        mdi.Dispose()
 
     End Sub
 
     Public Sub ShowUI_ImportMOCGroups() Implements IxlezaInterface_SpravaCen.ShowUI_ImportMOCGroups
         Dim mdi As New ImportMOCSkupiny(-1)
         mdi.ShowDialog()
+        mdi.Dispose()
     End Sub
 
     Public Sub ShowUI_ImportPCGroups() Implements IxlezaInterface_SpravaCen.ShowUI_ImportPCGroups
         Dim mdi As New FrmImportCen(-1)
         mdi.ShowDialog()
+        mdi.Dispose()
     End Sub
 End Class
