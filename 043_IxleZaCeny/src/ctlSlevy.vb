@@ -175,6 +175,7 @@ Public Class ctlSlevy
     Public Sub ResetOC(ByVal IDHladina As Integer)
 
         Dim cmd As New SqlClient.SqlCommand
+        Dim bHasSettings As Boolean = False
 
         Try
 
@@ -188,6 +189,13 @@ Public Class ctlSlevy
             cmd.Connection = Database.Connection
             cmd.ExecuteNonQuery()
 
+            cmd.CommandText = "SELECT COUNT(*) FROM SYSTEM_Kontakty_Ceny where ID_Skupina=@IDSkupina AND ID_Skupina_Typ=@IDSkupinaTyp AND ID_Kontakt=@IDKontakt AND isnull(ID_Area,-1)=@IDArea"
+            cmd.Parameters.AddWithValue("@IDSkupina", iIDSkupina)
+            cmd.Parameters.AddWithValue("@IDSkupinaTyp", CInt(iIDSkupinaTyp))
+            cmd.Parameters.AddWithValue("@IDKontakt", iIDDodavatel)
+            cmd.Parameters.AddWithValue("@IDArea", iIDArea)
+            bHasSettings = CInt(cmd.ExecuteScalar()) > 0
+
             ''reinitneme control :)
             initcontrol()
 
@@ -197,7 +205,7 @@ Public Class ctlSlevy
             Database.Close(cmd)
         End Try
 
-        RaiseEvent OnRabatChange(False)
+        RaiseEvent OnRabatChange(bHasSettings)
 
     End Sub
 
