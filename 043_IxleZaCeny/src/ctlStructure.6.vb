@@ -117,7 +117,8 @@ Partial Public Class ctlStructure
         Core.NETCore.Ceny.UI.ShowEditGlobalCenOblasti()
         ' The combo is refilled after the dialog so edited price areas appear, passing the value
         ' that was selected before.
-        Core.NETCore.PriceAreas.UI.FillListOfPriceAreas(Me.cboRegionlaniCenik, CInt(Me.cboRegionlaniCenik.SelectedItem.DataValue))
+        Dim iSelectedArea As Integer = If(Me.cboRegionlaniCenik.SelectedItem Is Nothing, -1, CInt(Me.cboRegionlaniCenik.SelectedItem.DataValue))
+        Core.NETCore.PriceAreas.UI.FillListOfPriceAreas(Me.cboRegionlaniCenik, iSelectedArea)
     End Sub
 
     Private Sub btnRCRules_Click(sender As Object, e As EventArgs) Handles btnRCRules.Click
