@@ -94,9 +94,10 @@ Public Class frmCopyConfiguration
             SQL.CommandTimeout = 60
             SQL.ExecuteNonQuery(5)
         Catch ex As Exception
-            ' The error is reported but not rethrown, so the form still closes with DialogResult
-            ' OK after a failed copy.
+            ' The error is reported but not rethrown; the form closes with DialogResult Cancel
+            ' after a failed copy.
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Finally
             ' Runs on both success and failure, so the command is always closed.
             Core.NETCore.Database.Close(SQL)
@@ -105,6 +106,7 @@ Public Class frmCopyConfiguration
 
     Private Function Validateform() As Boolean
         ' Both combos must have a selected item, or SelectedItem is Nothing here.
+        If Me.cboRC1.SelectedItem Is Nothing OrElse Me.cboRC2.SelectedItem Is Nothing Then Return False
         If Me.cboRC1.SelectedItem.DataValue = Me.cboRC2.SelectedItem.DataValue Then
             Ixleza.Controls.UI.MsgboxTranslated("Nelze kopírovat mezi stejnými regiony.", MsgBoxStyle.Information, Nothing, "")
             Return False
