@@ -154,7 +154,7 @@ Partial Class frmRCRule
         Me.nmProcentaPravidlo.FormatString = "#0.00"
         Me.nmProcentaPravidlo.Location = New System.Drawing.Point(503, 97)
         Me.nmProcentaPravidlo.MaskInput = "-nnn.nn"
-        Me.nmProcentaPravidlo.MinValue = 0
+        Me.nmProcentaPravidlo.MinValue = -999.99
         Me.nmProcentaPravidlo.Name = "nmProcentaPravidlo"
         Me.nmProcentaPravidlo.NumericType = Infragistics.Win.UltraWinEditors.NumericType.[Double]
         Me.nmProcentaPravidlo.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
