@@ -249,12 +249,13 @@ Public Class frmRCRule
 
         If (e.Item.Group.Key = "act") Then
 
-            Dim prTypFrm1 As New frmRCRulePriceType(e.Item.Tag)
-            If prTypFrm1.ShowDialog = Windows.Forms.DialogResult.OK Then
-                e.Item.SubItems("PriceType").Value = prTypFrm1.Rule.PriceType
-                e.Item.SubItems("Procento").Value = prTypFrm1.Rule.PriceCharge
-                e.Item.Tag = prTypFrm1.Rule
-            End If
+            Using prTypFrm1 As New frmRCRulePriceType(e.Item.Tag)
+                If prTypFrm1.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    e.Item.SubItems("PriceType").Value = prTypFrm1.Rule.PriceType
+                    e.Item.SubItems("Procento").Value = prTypFrm1.Rule.PriceCharge
+                    e.Item.Tag = prTypFrm1.Rule
+                End If
+            End Using
         End If
     End Sub
 
