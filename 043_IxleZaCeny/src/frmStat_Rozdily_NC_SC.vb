@@ -67,6 +67,7 @@ Public Class frmStat_Rozdily_NC_SC
 
 			Core.NETCore.UserInterface.UI.TaskHide()
 		Catch ex As Exception
+			Core.NETCore.UserInterface.UI.TaskHide()
 			Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 		End Try
 	End Sub
@@ -144,23 +145,24 @@ Public Class frmStat_Rozdily_NC_SC
             Case "Aktualizovat"
 				Nacist()
 			Case "PrepocetCen"
-				Dim pnlGen As New frmGeneratorCenVyber
-				If (pnlGen.ShowDialog = Windows.Forms.DialogResult.OK) Then
-					Dim i As Integer
-					For i = 0 To IxleZaGrid1.Selected.Rows.Count - 1
-						' Rows without a product ID are skipped. Nothing is recalculated unless
-						' the dialog asks for counter prices to be proposed.
-						If Val(IxleZaGrid1.Selected.Rows(i).Cells("IDProdukt").Value & "") > 0 And pnlGen.chkNavrhnoutMOC.Checked Then
-                            Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutPultovouCenuProduktu(CInt(Val(IxleZaGrid1.Selected.Rows(i).Cells("IDProdukt").Value & "")), 1, CInt(pnlGen.cboRegionalniCenik.SelectedItem.DataValue))
+				Using pnlGen As New frmGeneratorCenVyber
+					If (pnlGen.ShowDialog = Windows.Forms.DialogResult.OK) Then
+						Dim i As Integer
+						For i = 0 To IxleZaGrid1.Selected.Rows.Count - 1
+							' Rows without a product ID are skipped. Nothing is recalculated unless
+							' the dialog asks for counter prices to be proposed.
+							If Val(IxleZaGrid1.Selected.Rows(i).Cells("IDProdukt").Value & "") > 0 And pnlGen.chkNavrhnoutMOC.Checked Then
+	                            Core.NETCore.Ceny.Prodejni.Produktove.NavrhnoutPultovouCenuProduktu(CInt(Val(IxleZaGrid1.Selected.Rows(i).Cells("IDProdukt").Value & "")), 1, CInt(pnlGen.cboRegionalniCenik.SelectedItem.DataValue))
 
-                        End If
-                    Next
+	                        End If
+	                    Next
 
-                    ' Reloading reruns the whole query, so the user is asked first.
-                    If (Ixleza.Controls.UI.MsgboxTranslated("Aktualizovat sestavu?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes) Then
-                        Nacist()
-                    End If
-                End If
+	                    ' Reloading reruns the whole query, so the user is asked first.
+	                    If (Ixleza.Controls.UI.MsgboxTranslated("Aktualizovat sestavu?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes) Then
+	                        Nacist()
+	                    End If
+	                End If
+				End Using
             Case "Export"
                 Core.NETCore.Exporting.DataExporter.ExportGrid(IxleZaGrid1)
         End Select
