@@ -7,6 +7,7 @@ Imports Ixleza
 
 Public Class Add_Doprava
     Public AddNewMode As Boolean = False
+    Private m_Ulozeno As Boolean = False
 
     Public Sub Nacist()
 
@@ -44,6 +45,7 @@ Public Class Add_Doprava
     Public Sub Ulozit()
 
         ' Aktualizovat
+        m_Ulozeno = False
         Dim CommandSQL As New SqlClient.SqlCommand
         CommandSQL.Connection = Database.Connection
 
@@ -60,6 +62,7 @@ Public Class Add_Doprava
             CommandSQL.Parameters.AddWithValue("@SkupinaID", CboSkupina.SelectedItem.DataValue)
             CommandSQL.Parameters.AddWithValue("@ID", Val(Tag))
             CommandSQL.ExecuteNonQuery()
+            m_Ulozeno = True
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
@@ -70,8 +73,12 @@ Public Class Add_Doprava
     End Sub
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
-        ' Ulozit handles its own errors, so the dialog closes with OK even when the save fails.
+        ' Ulozit handles its own errors, so the dialog stays open when the save fails.
         Ulozit()
+        If Not m_Ulozeno Then
+            DialogResult = Windows.Forms.DialogResult.None
+            Exit Sub
+        End If
         DialogResult = Windows.Forms.DialogResult.OK
         Close()
     End Sub
