@@ -13,8 +13,11 @@ Partial Public Class Add_NakladovyList
 
     'Vlastnosti tridy    
 
+    Private bUlozeno As Boolean
+
     Public Sub Ulozit()
 
+        bUlozeno = False
         If ValidateForm() = False Then Exit Sub
         'Deklarace databazovych objektu  
         Dim cmd As New SqlClient.SqlCommand
@@ -110,6 +113,7 @@ Partial Public Class Add_NakladovyList
             ' Spusteni jednotlivych SQL prikazu
             cmd.CommandText = sSQL
             cmd.ExecuteNonQuery()
+            bUlozeno = True
 
 
             Exit Sub
@@ -143,6 +147,7 @@ Partial Public Class Add_NakladovyList
 
 
         Catch ex As Exception
+            Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(181), MsgBoxStyle.Information, Nothing, "")
             Return False
         End Try
     End Function
@@ -153,6 +158,7 @@ Partial Public Class Add_NakladovyList
             Case DialogResult.OK
                 If ValidateForm() = True Then
                     Ulozit()
+                    If bUlozeno = False Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
@@ -175,6 +181,7 @@ Partial Public Class Add_NakladovyList
         Tisk_NakList.Nacist()
 
         Tisk_NakList.ShowDialog()
+        Tisk_NakList.Dispose()
 
 
     End Sub
