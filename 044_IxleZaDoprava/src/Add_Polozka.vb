@@ -18,9 +18,8 @@ Public Class Add_Polozka
 
     Private Sub Add_Polozka_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Try
-
-        Catch ex As Exception
             Me.TxtHodnota.Focus()
+        Catch ex As Exception
         End Try
     End Sub
 
