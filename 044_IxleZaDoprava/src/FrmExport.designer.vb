@@ -368,7 +368,7 @@ Partial Class FrmExport
         Me.UltraLabel1.Name = "UltraLabel1"
         Me.UltraLabel1.Size = New System.Drawing.Size(116, 20)
         Me.UltraLabel1.TabIndex = 276
-        Me.UltraLabel1.Tag = "<LS:37#>"
+        Me.UltraLabel1.Tag = ""
         Me.UltraLabel1.Text = "WebService URL :"
         '
         'chkUseWebService
@@ -509,7 +509,7 @@ Partial Class FrmExport
         UltraTab2.TabPage = Me.UltraTabPageControl3
         UltraTab2.Text = "Jiný způsob odeslání"
         Me.UltraTabControl4.Tabs.AddRange(New Infragistics.Win.UltraWinTabControl.UltraTab() {UltraTab2})
-        Me.UltraTabControl4.Tag = "<LS:33#>"
+        Me.UltraTabControl4.Tag = ""
         Me.UltraTabControl4.ViewStyle = Infragistics.Win.UltraWinTabControl.ViewStyle.VisualStudio2005
         '
         'UltraTabSharedControlsPage3
