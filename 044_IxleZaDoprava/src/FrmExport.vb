@@ -43,7 +43,7 @@ Partial Public Class FrmExport
         Cbo_Format.Items.Add(Core.Doprava.Enums.Dopravci.GLS_DobirkovyTestovaciSoubor, "GLS - Data dobírek")
         Cbo_Format.Items.Add(Core.Doprava.Enums.Dopravci.GEIS_SK_Data, "GEIS PARCEL- Převod")
         Cbo_Format.Items.Add(Core.Doprava.Enums.Dopravci.GEIS_SK_Data_dobirka, "GEIS PARCEL- Dobírka")
-        ' Index 0 is the "<není>" entry, so ValidateForm's -1 check passes without a carrier being
+        ' Index 0 is the "<není>" entry, which ValidateForm rejects like -1, so a carrier must be
         ' chosen.
         Cbo_Format.SelectedIndex = 0
         Loaded = True
@@ -236,14 +236,15 @@ Partial Public Class FrmExport
             If GRD.Rows(i).IsFilteredOut = False Then _Collection.Add(GRD.Rows(i).Cells("ID").Value)
         Next
 
-        Dim _Form As New FrmVaha(_Collection)
-        _Form.ShowDialog()
+        Using _Form As New FrmVaha(_Collection)
+            _Form.ShowDialog()
 
-        If _Form.DialogResult = Windows.Forms.DialogResult.OK Then
-            Return Windows.Forms.DialogResult.OK
-        Else
-            Return Windows.Forms.DialogResult.Abort
-        End If
+            If _Form.DialogResult = Windows.Forms.DialogResult.OK Then
+                Return Windows.Forms.DialogResult.OK
+            Else
+                Return Windows.Forms.DialogResult.Abort
+            End If
+        End Using
     End Function
 
     ''' <summary>
@@ -262,7 +263,7 @@ Partial Public Class FrmExport
 
     Private Function ValidateForm() As Boolean
 
-        If Cbo_Format.SelectedIndex = -1 Then
+        If Cbo_Format.SelectedIndex <= 0 Then
             Ixleza.Controls.UI.MsgboxTranslated(Language.Translator.LocalizedString(179), MsgBoxStyle.Information, Nothing, "")
             Cbo_Format.Focus()
             Return False
@@ -335,9 +336,9 @@ Partial Public Class FrmExport
             End If
 
             ' Default name is the carrier's display text, "_", then the time, with ".txt" added in
-            ' the final Else. "hh" is a 12-hour clock, while the carrier-specific names below use
-            ' "HH".
-            FileName = Cbo_Format.SelectedItem.DisplayText & "_" & Format(Now, "ddMMyy_hhmmss")
+            ' the final Else. The hour uses the 24-hour "HH", as the carrier-specific names below
+            ' do.
+            FileName = Cbo_Format.SelectedItem.DisplayText & "_" & Format(Now, "ddMMyy_HHmmss")
 
             If (Val(Cbo_Format.SelectedItem.DataValue) = Core.Doprava.Enums.Dopravci.Dpd_new) Then
                 ' DPD names have no extension: "CODCUSDATA_", the customer ID, "_CUST_1384_D", the
