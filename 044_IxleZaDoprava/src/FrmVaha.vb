@@ -72,10 +72,10 @@ Public Class FrmVaha
             End If
         End If
 
-        ' With CellClickAction.RowSelect the click has selected the row, so the first selected row
+        ' With CellClickAction.RowSelect the click has selected the row, so the double-clicked row
         ' is edited.
         If grd.Selected.Rows.Count > 0 Then
-            Edit(CInt(grd.Selected.Rows(0).Cells("ID").Value))
+            Edit(CInt(rowElement.Row.Cells("ID").Value))
         End If
 
     End Sub
@@ -138,8 +138,9 @@ Public Class FrmVaha
     End Sub
 
     Public Sub Edit(ByVal ID As Integer)
-        Dim addv As New AddVaha(ID)
-        addv.ShowDialog()
+        Using addv As New AddVaha(ID)
+            addv.ShowDialog()
+        End Using
         ' Reloads so the grid shows the weight just saved by the dialog.
         Nacist()
     End Sub
