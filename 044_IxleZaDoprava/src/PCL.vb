@@ -12,24 +12,26 @@ Public Class PCL
     ''' </summary>
     Public Shared Function Add() As Integer
         Dim NewID As Integer = NETCore.Database.NewID("DOPRAVA_NakladoveListy")
-        Dim frm As New Add_NakladovyList(NewID, True)
-        If frm.ShowDialog = DialogResult.OK Then
-            Return NewID
-        Else
-            Return -1
-        End If
+        Using frm As New Add_NakladovyList(NewID, True)
+            If frm.ShowDialog = DialogResult.OK Then
+                Return NewID
+            Else
+                Return -1
+            End If
+        End Using
     End Function
 
     ''' <summary>
     ''' True only when the user confirms with OK; any other way of closing gives False.
     ''' </summary>
     Public Shared Function Open(ByVal ID As Integer) As Boolean
-        Dim frm As New Add_NakladovyList(ID, False)
-        If frm.ShowDialog = DialogResult.OK Then
-            Return True
-        Else
-            Return False
-        End If
+        Using frm As New Add_NakladovyList(ID, False)
+            If frm.ShowDialog = DialogResult.OK Then
+                Return True
+            Else
+                Return False
+            End If
+        End Using
     End Function
 
     Public Shared Function Delete(ByVal ID As Integer) As Boolean
