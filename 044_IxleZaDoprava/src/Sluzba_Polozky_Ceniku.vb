@@ -163,6 +163,11 @@ Public Class Sluzba_Polozky_Ceniku
     Private Sub Sluzba_Polozky_Ceniku_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If Grd.Rows.Count > 0 Then
             If Me.DialogResult = Windows.Forms.DialogResult.OK Then
+                If Grd.Selected.Rows.Count = 0 Then
+                    Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(167), MsgBoxStyle.Information, Nothing, "")
+                    e.Cancel = True
+                    Exit Sub
+                End If
                 ' Cena_MJ of the selected row becomes both the counter and the selling price. The
                 ' grid allows only single row selection, so Rows(0) is the only selected row.
                 i_Cena.CenaPultova = Grd.Selected.Rows(0).Cells("Cena_MJ").Value
