@@ -143,7 +143,7 @@ Public Class Synaptic_Doprava_Automat
     ''' <summary>
     ''' Selection changes from the keyboard and the mouse, so the buttons are refreshed on both.
     ''' </summary>
-    Private Sub Grd_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Grd.KeyDown
+    Private Sub Grd_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Grd.KeyDown, Grd.KeyUp
         Set_Tlacitka()
     End Sub
 
@@ -177,31 +177,33 @@ Public Class Synaptic_Doprava_Automat
             ' The clicked row is already selected because a cell click selects the whole row.
             Edit()
         Catch ex As Exception
-
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
 
     End Sub
 
     Public Sub Add()
 
-        Dim add_form As New Add_Auto_Polozka
-        add_form.AddNewMode = True
-        add_form.i_ID_Doprava = Me.i_ID_Doprava
-        ' The new item's ID is reserved before the dialog opens.
-        add_form.Tag = NewID("AUTOMAT_Polozky_Dopravy")
-        add_form.Nacist()
-        ' The grid reloads only when the dialog returns OK.
-        If add_form.ShowDialog = DialogResult.OK Then Nacist()
+        Using add_form As New Add_Auto_Polozka
+            add_form.AddNewMode = True
+            add_form.i_ID_Doprava = Me.i_ID_Doprava
+            ' The new item's ID is reserved before the dialog opens.
+            add_form.Tag = NewID("AUTOMAT_Polozky_Dopravy")
+            add_form.Nacist()
+            ' The grid reloads only when the dialog returns OK.
+            If add_form.ShowDialog = DialogResult.OK Then Nacist()
+        End Using
 
     End Sub
 
     Public Sub Edit()
 
-        Dim edit_form As New Add_Auto_Polozka
-        edit_form.i_ID_Doprava = Me.i_ID_Doprava
-        edit_form.Tag = Grd.Selected.Rows(0).Cells("ID").Value
-        edit_form.Nacist()
-        If edit_form.ShowDialog = DialogResult.OK Then Nacist()
+        Using edit_form As New Add_Auto_Polozka
+            edit_form.i_ID_Doprava = Me.i_ID_Doprava
+            edit_form.Tag = Grd.Selected.Rows(0).Cells("ID").Value
+            edit_form.Nacist()
+            If edit_form.ShowDialog = DialogResult.OK Then Nacist()
+        End Using
 
     End Sub
 
