@@ -178,7 +178,13 @@ Public Class Synaptic_Vydej_Sluzba
                 ' from the list.
                 If GetPocetSluzeb() = 1 Then
                     p_SluzbaID = Val(rd("ID") & "")
-                    Call Get_Ceny(p_SluzbaID, Val(rd("Cena_IndividualniNastaveni") & ""))
+                    Select Case Val(rd("Je_Sluzba") & "")
+                        Case 1
+                            Call Get_Ceny(p_SluzbaID, Val(rd("Cena_IndividualniNastaveni") & ""))
+                        Case 2
+                            'cena z hladiny
+                            Call Get_Ceny(p_SluzbaID, TypCeny.zHladiny)
+                    End Select
                 Else
                     Dim fs As New Sluzba_Seznam_Sluzeb
                     Call fs.Nacist(TxtKodZbozi.Text)
@@ -196,6 +202,7 @@ Public Class Synaptic_Vydej_Sluzba
                                 Call Get_Ceny(p_SluzbaID, TypCeny.zHladiny)
                         End Select
                     End If
+                    fs.Dispose()
                 End If
 
             Else
