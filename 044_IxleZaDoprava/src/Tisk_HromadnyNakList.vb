@@ -128,9 +128,9 @@ Public Class Tisk_HromadnyNakList
         Dim Value As Boolean = True
 
         'nastaví hodnotu IDtisopisu
-        Me.iIDTiskopis = CboDokument.SelectedItem.DataValue
+        If CboDokument.SelectedItem IsNot Nothing Then Me.iIDTiskopis = CboDokument.SelectedItem.DataValue
         'nast¨avý pouzitou tiskrnu
-        Me.iPrinterName = CboTiskarna.SelectedItem.DisplayText
+        If CboTiskarna.SelectedItem IsNot Nothing Then Me.iPrinterName = CboTiskarna.SelectedItem.DisplayText
         'nastaví iPocetKopii
         Me.iPocetKopii = nm_Kopie.Value
 
@@ -197,7 +197,7 @@ Public Class Tisk_HromadnyNakList
     ''' <param name="sender">Objekt formuláře.</param>
     ''' <param name="e">Parametry události obsahují parametr typu System.EventArgs a nezpracovali jsme se sem.</param>
     Private Sub BtnSeting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSeting.Click
-        Core.Printing.UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
+        If CboDokument.SelectedItem IsNot Nothing Then Core.Printing.UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
     End Sub
 
 #Region "Buttons"
