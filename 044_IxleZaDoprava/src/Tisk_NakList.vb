@@ -42,7 +42,7 @@ Public Class Tisk_NakList
     Sub Print()
 
         Printing.Print.Print(CboDokument.SelectedItem.DataValue, _
-                        "Faktura : " & i_DokladOdberatel, _
+                        "Faktura : " & i_DokladCislo, _
                         Me.Tag, _
                         "", _
                         "", _
