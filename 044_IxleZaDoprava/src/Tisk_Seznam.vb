@@ -45,7 +45,11 @@ Public Class Tisk_Seznam
     End Sub
 
     Private Sub BtnTisk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTisk.Click
-        Print()
+        Try
+            Print()
+        Catch ex As Exception
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description)
+        End Try
     End Sub
 
     Private Sub CboDokument_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboDokument.ValueChanged
