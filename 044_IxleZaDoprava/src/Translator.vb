@@ -538,10 +538,10 @@ Public Class Translator
 					Dim value = {"Stát :", "Kraj:", "", "", "", "", "", ""}
 					Return value(Ixleza.Controls.TSaver.ActiveLanguage)
 				Case 160
-					Dim value = {"IČ :", "NIP:", "", "", "", "", "", ""}
+					Dim value = {"IČ :", "Regon:", "", "", "", "", "", ""}
 					Return value(Ixleza.Controls.TSaver.ActiveLanguage)
 				Case 161
-					Dim value = {"DIČ :", "Regon:", "", "", "", "", "", ""}
+					Dim value = {"DIČ :", "NIP:", "", "", "", "", "", ""}
 					Return value(Ixleza.Controls.TSaver.ActiveLanguage)
 				Case 162
 					Dim value = {"Telefon :", "Telefon:", "", "", "", "", "", ""}
