@@ -34,9 +34,13 @@ Partial Public Class BankParser
                     PolozkaDetaily = Nothing
                 End Try
                 If DebetKredit = "CRDT" Then
-                    ' Unlike IBAN and name, BIC is not wrapped in a Try, so an entry without it
-                    ' throws and the whole file returns Chyba.
-                    Polozka.SwiftProtistrana = xmlNtry.SelectSingleNode("/x:Ntry/x:NtryDtls/x:TxDtls/x:RltdAgts/x:DbtrAgt/x:FinInstnId/x:BIC", nsMgr).InnerText
+                    ' Like IBAN and name, BIC is wrapped in a Try, so an entry without it
+                    ' gets an empty BIC.
+                    Try
+                        Polozka.SwiftProtistrana = xmlNtry.SelectSingleNode("/x:Ntry/x:NtryDtls/x:TxDtls/x:RltdAgts/x:DbtrAgt/x:FinInstnId/x:BIC", nsMgr).InnerText
+                    Catch ex As Exception
+                        Polozka.SwiftProtistrana = ""
+                    End Try
                     Try
                         Polozka.IBANProtistrana = xmlNtry.SelectSingleNode("/x:Ntry/x:NtryDtls/x:TxDtls/x:RltdPties/x:DbtrAcct/x:Id/x:IBAN", nsMgr).InnerText
                     Catch ex As Exception
@@ -120,6 +124,7 @@ Partial Public Class BankParser
 
             File = New IO.StreamReader(Soubor, System.Text.Encoding.GetEncoding(1250))
             ObsahSouboru = File.ReadToEnd
+            File.Close()
             ' Splitting on vbNewLine separates only CRLF line endings; a file with bare LF becomes
             ' one line, and no record is found.
             Radky = Split(ObsahSouboru, vbNewLine)
@@ -162,7 +167,6 @@ Partial Public Class BankParser
                 End If
             Next
 
-            File.Close()
             GetVypis_FIO_ABO_GPC = ErrRetCode.Nacten
         Catch ex As Exception
             GetVypis_FIO_ABO_GPC = ErrRetCode.Chyba
@@ -323,10 +327,12 @@ Partial Public Class BankParser
                                 ' starts at position 2, the currency at 8 and the amount at 11.
                                 Vypis.DatumPocatek = GetDatumYYMMDD(Mid(Radek_Data, 2, 6))
                                 Vypis.ZustatekPocatek = Mid(Radek_Data, 11, 15)
+                                If Mid(Radek_Data, 1, 1) = "D" Then Vypis.ZustatekPocatek = -Vypis.ZustatekPocatek
                                 Vypis.Mena = Currency.Currency(Currency.GetCurrencyByISO(Mid(Radek_Data, 8, 3)))
                             Case ":64:" 'konec zustatek a mena
                                 Vypis.DatumKonec = GetDatumYYMMDD(Mid(Radek_Data, 2, 6))
                                 Vypis.ZustatekKonec = Mid(Radek_Data, 11, 15)
+                                If Mid(Radek_Data, 1, 1) = "D" Then Vypis.ZustatekKonec = -Vypis.ZustatekKonec
                         End Select
                     Catch ex As Exception
 
@@ -345,6 +351,7 @@ Partial Public Class BankParser
                 Vypis.ZustatekKonecZnak = "-"
             End If
             File.Close()
+            GetVypis_BKS_MT940_STA = ErrRetCode.Nacten
         Catch ex As Exception
             GetVypis_BKS_MT940_STA = ErrRetCode.Chyba
             MsgBox(Err.Description)
