@@ -38,7 +38,7 @@ Partial Public Class BankParser
                     ObsahPolozky = Trim(ObsahPolozky)
 
                     ' With fewer than 15 fields this block never runs; Vypis stays as it was
-                    ' passed in and the function still returns Nacten.
+                    ' passed in and the function returns Chyba.
                     If Len(ObsahPolozky) > 0 Then
                         ' Split is zero-based, so Polozky(n) holds field n+1; field 5 lands in
                         ' Polozky(4). A "|" inside a field would shift every later index.
@@ -93,7 +93,11 @@ Partial Public Class BankParser
             End While
 
             FileClose(1)
-            GetVypis_CitiBank_CZ_csv_Ver2 = ErrRetCode.Nacten
+            If Index <= 15 Then
+                GetVypis_CitiBank_CZ_csv_Ver2 = ErrRetCode.Chyba
+            Else
+                GetVypis_CitiBank_CZ_csv_Ver2 = ErrRetCode.Nacten
+            End If
         Catch ex As Exception
             GetVypis_CitiBank_CZ_csv_Ver2 = ErrRetCode.Chyba
             ' Any failure, including an index past the end of the split array, ends here with
