@@ -41,7 +41,7 @@ Partial Public Class BankParser
                 ' The case numbers below are field positions, and they shift if an earlier field
                 ' contains a comma.
                 Input(1, Radek)
-                sSplit = ""
+                If Citac = 1 Then sSplit = ""
                 Select Case Citac
                     Case 3
                         Vypis.UcetCislo = Replace(Trim(Mid(Radek, 23, 20)), """", "")
@@ -353,7 +353,7 @@ Partial Public Class BankParser
                     ' The buffer must also have a dot in its last seven characters, so it keeps
                     ' growing until such a value follows the label. It is then cleared so it is
                     ' not parsed as an item.
-                    If InStr(lVypisRadky, "točný zostatok") <> 0 And InStr(Mid(Trim(lVypisRadky), Len(Trim(lVypisRadky)) - 6, 7), ".") <> 0 Then
+                    If InStr(lVypisRadky, "točný zostatok") <> 0 AndAlso InStr(Mid(Trim(lVypisRadky), Len(Trim(lVypisRadky)) - 6, 7), ".") <> 0 Then
                         lPolozkaVypis = True
                         lVypisRadky = ""
                     End If
