@@ -34,11 +34,11 @@ Partial Public Class BankParser
         Dim Pol As Polozka
         Dim Data As String
         Dim vsData As Array
+        Dim oRead As System.IO.StreamReader = Nothing
 
         Try
             Data = ""
-            Dim oRead As System.IO.StreamReader
-            oRead = System.IO.File.OpenText(Soubor)
+            oRead = New System.IO.StreamReader(Soubor, System.Text.Encoding.GetEncoding(1250))
             Data = oRead.ReadToEnd()
             vsData = Split(Data, vbCrLf)
             ' Starts at 1 to skip the column header in row 0.
@@ -108,6 +108,7 @@ Partial Public Class BankParser
             GetPolozky_CitiBank_SK_csv_Ver0 = ErrRetCode.Nacten
         Catch ex As Exception
             GetPolozky_CitiBank_SK_csv_Ver0 = ErrRetCode.Chyba
+            If oRead IsNot Nothing Then oRead.Close()
             FileClose(1)
         End Try
     End Function
@@ -311,9 +312,10 @@ Partial Public Class BankParser
     ''' </summary>
     Public Shared Function GetVypis_CSOB_CZ_GPC_Ver_0(ByVal Soubor As String, ByVal Vypis As Vypis) As ErrRetCode
         Dim FP As Integer
+        Dim oRead As StreamReader = Nothing
 
         Try
-            Dim oRead As StreamReader = New StreamReader(Soubor, System.Text.Encoding.ASCII)
+            oRead = New StreamReader(Soubor, System.Text.Encoding.ASCII)
             Dim Data As String
             Dim vsData As String()
             Data = oRead.ReadToEnd
@@ -377,6 +379,7 @@ Partial Public Class BankParser
             GetVypis_CSOB_CZ_GPC_Ver_0 = ErrRetCode.Nacten
         Catch ex As Exception
             GetVypis_CSOB_CZ_GPC_Ver_0 = ErrRetCode.Chyba
+            If oRead IsNot Nothing Then oRead.Close()
         End Try
 
     End Function
