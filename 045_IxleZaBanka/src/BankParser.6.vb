@@ -17,6 +17,7 @@ Partial Public Class BankParser
         Try
             Dim objReader As New System.IO.StreamReader(Soubor, System.Text.Encoding.Default)
             Dim sLine As String = objReader.ReadToEnd
+            objReader.Close()
             ' Each piece keeps any trailing CR. Columns are counted from the start of the line, so
             ' the field positions are unaffected.
             Dim Pole_Radek() As String = Split(sLine, vbLf)
@@ -173,8 +174,6 @@ Partial Public Class BankParser
 
             Next
 
-            objReader.Close()
-
             Return ErrRetCode.Nacten
 
         Catch ex As Exception
@@ -193,8 +192,9 @@ Partial Public Class BankParser
     ''' <remarks></remarks>
     Public Shared Function GetVypis_CSOB_CZ_GPC_Ver_2(ByVal Soubor As String, ByVal Vypis As Vypis) As ErrRetCode
         Try
-            Dim objReader As New StreamReader(Soubor, System.Text.Encoding.ASCII)
+            Dim objReader As New StreamReader(Soubor, System.Text.Encoding.GetEncoding(1250))
             Dim sLine As String = objReader.ReadToEnd()
+            objReader.Close()
             Dim Pole_Radek() As String = Split(sLine, vbCr)
             Dim i As Integer = 0
 
@@ -242,8 +242,6 @@ Partial Public Class BankParser
             ' after it.
             Vypis.Mena = Currency.Currency(InterniUcty.IDMena(Vypis.UcetCislo))
 
-            objReader.Close()
-
             Return ErrRetCode.Nacten
 
         Catch ex As Exception
@@ -260,6 +258,7 @@ Partial Public Class BankParser
             Dim objReader As New System.IO.StreamReader(Soubor, System.Text.Encoding.Default)
 
             Dim sLine As String = objReader.ReadToEnd
+            objReader.Close()
             Dim Pole_Radek() As String = Split(sLine, vbLf)
 
             Dim i As Integer = 0
@@ -387,8 +386,6 @@ Partial Public Class BankParser
                     Polozky.Add(Polozka)
                 End If
             Next
-
-            objReader.Close()
 
             Return ErrRetCode.Nacten
 
