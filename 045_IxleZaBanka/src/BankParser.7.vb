@@ -4,6 +4,7 @@ Imports Core.NETCore
 Imports System.IO
 Imports System.Xml
 Imports System.Text
+Imports System.Text.RegularExpressions
 
 
 Partial Public Class BankParser
@@ -21,12 +22,13 @@ Partial Public Class BankParser
             Try
                 xmlDoc.Load(Soubor)
             Catch
-                ' Fallback for files that fail to parse. Every "&" becomes a numeric character
-                ' reference so that bare ampersands in the text no longer break the XML.
+                ' Fallback for files that fail to parse. Every "&" that does not start an entity
+                ' reference becomes a numeric character reference so that bare ampersands in the
+                ' text no longer break the XML.
                 Try
                     Dim input As StreamReader = File.OpenText(Soubor)
                     Dim vystup As String = input.ReadToEnd()
-                    vystup = vystup.Replace("&", "&#038;")
+                    vystup = Regex.Replace(vystup, "&(?!#[0-9]+;|#x[0-9A-Fa-f]+;|[A-Za-z][A-Za-z0-9]*;)", "&#038;")
                     input.Close()
                     xmlDoc.LoadXml(vystup)
                 Catch
@@ -184,18 +186,18 @@ Partial Public Class BankParser
             ' assignment.
             Vypis.ObratDebet = Replace(xmlDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:TxsSummry/x:TtlDbtNtries/x:Sum", ns).InnerText, ".", ",")
             Vypis.ObratKredit = Replace(xmlDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:TxsSummry/x:TtlCdtNtries/x:Sum", ns).InnerText, ".", ",")
-            ' All three balances read the first Bal element of the statement, so they get the same
-            ' amount.
+            ' The closing balance reads the Bal element typed CLBD. The current and opening
+            ' balances read the first Bal element of the statement.
             Vypis.Zustatek = Replace(xmlDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:Bal/x:Amt", ns).InnerText, ".", ",")
-            Vypis.ZustatekKonec = Replace(xmlDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:Bal/x:Amt", ns).InnerText, ".", ",")
+            Vypis.ZustatekKonec = Replace(xmlDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:Bal[x:Tp/x:CdOrPrtry/x:Cd='CLBD']/x:Amt", ns).InnerText, ".", ",")
             Vypis.ZustatekPocatek = Replace(xmlDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:Bal/x:Amt", ns).InnerText, ".", ",")
-            Vypis.Mena = Core.NETCore.WorldRegions.Currency.Currency(Core.NETCore.BankovniUcty.InterniUcty.IDMena(Vypis.UcetCislo))
             Vypis.iObratDebetPocetPolozek = xmlDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:TxsSummry/x:TtlDbtNtries/x:NbOfNtries", ns).InnerText
             Vypis.iObratKreditPocetPolozek = xmlDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:TxsSummry/x:TtlCdtNtries/x:NbOfNtries", ns).InnerText
             ' Drops the first 10 characters of the IBAN and keeps the rest as a number. For a
             ' 24-character Slovak IBAN, that is the country code, check digits, bank code and
             ' 6-digit prefix, which leaves the 10-digit account without its leading zeros.
             Vypis.UcetCislo = Val(Vypis.IBAN.Remove(0, 10) & "")
+            Vypis.Mena = Core.NETCore.WorldRegions.Currency.Currency(Core.NETCore.BankovniUcty.InterniUcty.IDMena(Vypis.UcetCislo))
 
             ' Zero counts as "+".
             If Vypis.ZustatekPocatek >= 0 Then Vypis.ZustatekPocatekZnak = "+" Else Vypis.ZustatekPocatekZnak = "-"
@@ -278,8 +280,8 @@ Partial Public Class BankParser
 
                 ElseIf CredDebIndicator = "DBIT" Then
                     Try
-                        pol.Swift = _xml.SelectSingleNode("/x:Ntry/x:NtryDtls/x:TxDtls/x:RltdAgts/x:CdtrAgt/x:FinInstnId/x:BIC", ns).InnerText
-                    Catch ex As Exception : pol.Swift = ""
+                        pol.SwiftProtistrana = _xml.SelectSingleNode("/x:Ntry/x:NtryDtls/x:TxDtls/x:RltdAgts/x:CdtrAgt/x:FinInstnId/x:BIC", ns).InnerText
+                    Catch ex As Exception : pol.SwiftProtistrana = ""
                     End Try
                     Try
                         pol.IBANProtistrana = _xml.SelectSingleNode("/x:Ntry/x:NtryDtls/x:TxDtls/x:RltdPties/x:CdtrAcct/x:Id/x:IBAN", ns).InnerText
@@ -290,7 +292,7 @@ Partial Public Class BankParser
                     Catch ex As Exception : pol.IBAN = ""
                     End Try
                     Try
-                        pol.NazevPlatce = _xml.SelectSingleNode("/x:Ntry/x:NtryDtls/x:TxDtls/x:RltdPties/x:CdtrAcct/x:Nm", ns).InnerText
+                        pol.NazevPlatce = _xml.SelectSingleNode("/x:Ntry/x:NtryDtls/x:TxDtls/x:RltdPties/x:Cdtr/x:Nm", ns).InnerText
                     Catch ex As Exception : pol.NazevPlatce = ""
                     End Try
                     Try
@@ -307,9 +309,9 @@ Partial Public Class BankParser
                 ' specific 456 and constant 308.
                 If EndToEndID IsNot Nothing Then
                     If EndToEndID.Length = 4 Then
-                        pol.SymbolVariabilni = Val(EndToEndID(1).Remove(0, 2))
-                        pol.SymbolKonstantni = Val(EndToEndID(3).Remove(0, 2))
-                        pol.SymbolSpecificky = Val(EndToEndID(2).Remove(0, 2))
+                        pol.SymbolVariabilni = Val(Mid(EndToEndID(1), 3))
+                        pol.SymbolKonstantni = Val(Mid(EndToEndID(3), 3))
+                        pol.SymbolSpecificky = Val(Mid(EndToEndID(2), 3))
                     Else
                         ' A reference with no "/" is taken whole as the variable symbol. Any other
                         ' part count sets all three symbols to 0.
@@ -384,6 +386,7 @@ Partial Public Class BankParser
             ' split below uses vbNewLine.
             Dim xStream As New StreamReader(Soubor, Encoding.GetEncoding(1250))
             Dim vystup As String = xStream.ReadToEnd
+            xStream.Close()
             Dim arr() As String = Split(vystup, vbNewLine)
 
             iPorRadek = 0
@@ -426,8 +429,6 @@ Partial Public Class BankParser
                 End If
 
             Next
-
-            xStream.Close()
 
             Return ErrRetCode.Nacten
         Catch ex As Exception
