@@ -127,6 +127,7 @@ Partial Public Class BankParser
             Dim Reader As New StreamReader(Soubor, System.Text.Encoding.GetEncoding(1250))
             Dim mzFile As String = Reader.ReadToEnd
             Dim lines() As String = Split(mzFile, vbNewLine)
+            Reader.Close()
 
             Dim i As Integer = 0
 
@@ -172,7 +173,6 @@ Partial Public Class BankParser
                 End If
             Next
 
-            Reader.Close()
             Return ErrRetCode.Nacten
         Catch ex As Exception
             Return ErrRetCode.Chyba
@@ -277,6 +277,7 @@ Partial Public Class BankParser
             Dim Reader As New StreamReader(Soubor, System.Text.Encoding.GetEncoding(1250))
             Dim mzFile As String = Reader.ReadToEnd
             Dim lines() As String = Split(mzFile, vbNewLine)
+            Reader.Close()
 
             Dim i As Integer = 0
 
@@ -311,7 +312,6 @@ Partial Public Class BankParser
                 End If
             Next
 
-            Reader.Close()
             Return ErrRetCode.Nacten
         Catch ex As Exception
             Return ErrRetCode.Chyba
@@ -414,6 +414,7 @@ Partial Public Class BankParser
             Dim Reader As New StreamReader(Soubor, System.Text.Encoding.GetEncoding(1250))
             Dim mzFile As String = Reader.ReadToEnd
             Dim lines() As String = Split(mzFile, vbNewLine)
+            Reader.Close()
 
             Dim i As Integer = 0
 
@@ -463,7 +464,6 @@ Partial Public Class BankParser
                 End If
             Next
 
-            Reader.Close()
             Return ErrRetCode.Nacten
         Catch ex As Exception
             Return ErrRetCode.Chyba
