@@ -130,6 +130,7 @@ Partial Public Class BankParser
             Dim reader As New StreamReader(Soubor, System.Text.Encoding.GetEncoding(1250))
             Dim Obsah As String = reader.ReadToEnd()
             Dim s() As String = Split(Obsah, vbCrLf)
+            reader.Close()
 
             Dim i As Integer = 0
             ' Every 074 line overwrites the header, so the last one in the file wins.
@@ -166,7 +167,6 @@ Partial Public Class BankParser
 
                 End If
             Next
-            reader.Close()
             GetVypis_UNICREDIT_SK__ABO_GPC = ErrRetCode.Nacten
         Catch ex As Exception
             GetVypis_UNICREDIT_SK__ABO_GPC = ErrRetCode.Chyba
@@ -259,6 +259,7 @@ Partial Public Class BankParser
             Dim reader As New StreamReader(Soubor, System.Text.Encoding.GetEncoding(1250))
             Dim Obsah As String = reader.ReadToEnd()
             Dim s() As String = Split(Obsah, vbCrLf)
+            reader.Close()
 
             Dim i As Integer = 0
             For i = 0 To s.Length - 1
@@ -290,7 +291,6 @@ Partial Public Class BankParser
 
                 End If
             Next
-            reader.Close()
             GetVypis_VUB_SK_ABO_GPC = ErrRetCode.Nacten
         Catch ex As Exception
             GetVypis_VUB_SK_ABO_GPC = ErrRetCode.Chyba
@@ -419,12 +419,12 @@ Partial Public Class BankParser
             ' only under a comma-decimal culture.
             Vypis.ObratDebet = Replace(objDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:TxsSummry/x:TtlDbtNtries/x:Sum", nsmgr).InnerText, ".", ",")
             Vypis.ObratKredit = Replace(objDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:TxsSummry/x:TtlCdtNtries/x:Sum", nsmgr).InnerText, ".", ",")
-            ' SelectSingleNode returns the first Bal element, so Zustatek, ZustatekKonec and
-            ' ZustatekPocatek all receive the same amount.
+            ' SelectSingleNode returns the first Bal element for Zustatek. ZustatekKonec and
+            ' ZustatekPocatek are picked by their balance type code.
             Vypis.Zustatek = Replace(objDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:Bal/x:Amt", nsmgr).InnerText, ".", ",")
 
-            Vypis.ZustatekKonec = Replace(objDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:Bal/x:Amt", nsmgr).InnerText, ".", ",")
-            Vypis.ZustatekPocatek = Replace(objDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:Bal/x:Amt", nsmgr).InnerText, ".", ",")
+            Vypis.ZustatekKonec = Replace(objDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:Bal[x:Tp/x:CdOrPrtry/x:Cd='CLBD']/x:Amt", nsmgr).InnerText, ".", ",")
+            Vypis.ZustatekPocatek = Replace(objDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:Bal[x:Tp/x:CdOrPrtry/x:Cd='OPBD' or x:Tp/x:CdOrPrtry/x:Cd='PRCD']/x:Amt", nsmgr).InnerText, ".", ",")
 
             Vypis.Mena = Currency.Currency(InterniUcty.IDMena(Vypis.UcetCislo))
             ' Item counts come from the statement summary, not from counting the entries.
