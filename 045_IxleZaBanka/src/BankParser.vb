@@ -166,7 +166,7 @@ Partial Public Class BankParser
                     ' IdxVety = 1.
                     Case Is > 15
 
-                        ' Each item has 45 fields. IdxVety 1 to 44 are joined with "|", and
+                        ' Each item has 45 fields. IdxVety 1 to 44 are joined with vbNullChar, and
                         ' IdxVety 45 completes the record. For example, the first item is fields
                         ' 16 to 60, and the second is fields 61 to 105.
                         Select Case IdxVety Mod (45) 'skakat od hlavicky k hlavicce
@@ -176,7 +176,7 @@ Partial Public Class BankParser
                                 Dim veta As Array
                                 ' veta holds indexes 0 to 44. Index 0 and indexes 19 and 20 are
                                 ' not copied into Polozka.
-                                veta = Split(ZpracovanyRadek, "|")
+                                veta = Split(ZpracovanyRadek, vbNullChar)
 
                                 Dim Polozka As New Polozka
                                 With Polozka
@@ -232,7 +232,7 @@ Partial Public Class BankParser
                                 ' discarded and no Polozka is added.
                                 ZpracovanyRadek = ""
                             Case Else
-                                ZpracovanyRadek = ZpracovanyRadek & Radek & "|" 'postupne nabaluj na string
+                                ZpracovanyRadek = ZpracovanyRadek & Radek & vbNullChar 'postupne nabaluj na string
                         End Select
 
                         'zapisuje riadok 15 + n.45. Vzdy je v riadku 3 stringu ID
