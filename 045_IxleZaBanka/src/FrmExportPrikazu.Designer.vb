@@ -188,7 +188,7 @@ Partial Class FrmExportPrikazu
         Me.IButton1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.IButton1.AutoTranslate = True
         Me.IButton1.ButtonStyle = Infragistics.Win.UIElementButtonStyle.WindowsXPCommandButton
-        Me.IButton1.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.IButton1.DialogResult = System.Windows.Forms.DialogResult.None
         Me.IButton1.Location = New System.Drawing.Point(405, 112)
         Me.IButton1.Name = "IButton1"
         Me.IButton1.ShowOutline = False
