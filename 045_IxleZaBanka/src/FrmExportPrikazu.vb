@@ -74,27 +74,30 @@ Public Class FrmExportPrikazu
                 oCity_Bank.createFile()
 
                 rec.Open("SELECT * from BANKA_Prikazy_Polozky where ID_Prikaz=" & iID, Core.CurrentConnection.mdCurrent.ADO, 2, 3)
-                While Not rec.EOF
-                    city_Transakce.d_castka = Core.NETCore.Database.cSysnum(rec.Fields("castka").Value & "")
-                    city_Transakce.da_datum_splatnosti = dDatum_Splatnosti
-                    city_Transakce.i_id_transakce = 1
-                    city_Transakce.sz_cislo_debetniho_uctu = FOrmatedFakturaUcet
-                    ' The reference joins the order ID (width 3) and the item ID (width 7), so it
-                    ' differs for each item of the order.
-                    city_Transakce.sz_nase_reference = Core.Utils.UtilsNumeric.FormatLong(iID, 3) & "" & Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("ID").Value & ""), 7)
-                    city_Transakce.sz_predcisli_cisla_uctu_prijemce = Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("Cil_Ucet_Predcisli").Value), 6)
-                    city_Transakce.sz_cislo_uctu_prijemce = Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("cil_ucet_cislo").Value), 10)
-                    city_Transakce.sz_kod_banky = Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("Cil_ucet_kodbanky").Value), 4)
-                    city_Transakce.sz_specificky_symbol = rec.Fields("specifickysymbol").Value
-                    city_Transakce.sz_konstantni_symbol = Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("konstantnisymbol").Value), 4)
-                    city_Transakce.sz_variabilni_symbol = Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("Variabilnisymbol").Value), 10)
-                    city_Transakce.sz_zprava_pro_prijemce = rec.Fields("zpravaprijemci").Value
-                    oCity_Bank.addLine(city_Transakce)
+                Try
+                    While Not rec.EOF
+                        city_Transakce.d_castka = Core.NETCore.Database.cSysnum(rec.Fields("castka").Value & "")
+                        city_Transakce.da_datum_splatnosti = dDatum_Splatnosti
+                        city_Transakce.i_id_transakce = 1
+                        city_Transakce.sz_cislo_debetniho_uctu = FOrmatedFakturaUcet
+                        ' The reference joins the order ID (width 3) and the item ID (width 7), so it
+                        ' differs for each item of the order.
+                        city_Transakce.sz_nase_reference = Core.Utils.UtilsNumeric.FormatLong(iID, 3) & "" & Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("ID").Value & ""), 7)
+                        city_Transakce.sz_predcisli_cisla_uctu_prijemce = Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("Cil_Ucet_Predcisli").Value), 6)
+                        city_Transakce.sz_cislo_uctu_prijemce = Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("cil_ucet_cislo").Value), 10)
+                        city_Transakce.sz_kod_banky = Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("Cil_ucet_kodbanky").Value), 4)
+                        city_Transakce.sz_specificky_symbol = rec.Fields("specifickysymbol").Value
+                        city_Transakce.sz_konstantni_symbol = Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("konstantnisymbol").Value), 4)
+                        city_Transakce.sz_variabilni_symbol = Core.Utils.UtilsNumeric.FormatLong(Val(rec.Fields("Variabilnisymbol").Value), 10)
+                        city_Transakce.sz_zprava_pro_prijemce = rec.Fields("zpravaprijemci").Value
+                        oCity_Bank.addLine(city_Transakce)
 
-                    rec.MoveNext()
-                End While
-                oCity_Bank.endFile()
-                rec.Close()
+                        rec.MoveNext()
+                    End While
+                    oCity_Bank.endFile()
+                Finally
+                    rec.Close()
+                End Try
                 rec = Nothing
 
             Case 2
@@ -184,19 +187,19 @@ Public Class FrmExportPrikazu
                     Case 2 ' CSOB banka
                         ' The slash in the account is replaced so that it does not split the path.
                         ' For example, "123456789/0800" becomes "123456789_0800".
-                        Str = ("\CSOB_" & Datum_Creation.ToString("ddMMyyyy_hhmm") & "_" & Replace(strUcet, "/", "_") & ".KPC")
+                        Str = ("\CSOB_" & Datum_Creation.ToString("ddMMyyyy_HHmm") & "_" & Replace(strUcet, "/", "_") & ".KPC")
                     Case 5
-                        Str = ("\CeskaSporitelna_" & Datum_Creation.ToString("ddMMyyyy_hhmm") & "_" & Replace(strUcet, "/", "_") & ".KPC")
+                        Str = ("\CeskaSporitelna_" & Datum_Creation.ToString("ddMMyyyy_HHmm") & "_" & Replace(strUcet, "/", "_") & ".KPC")
                     Case 4
-                        Str = ("\KB(eFactoring)_" & Datum_Creation.ToString("ddMMyyyy_hhmm") & "_" & Replace(strUcet, "/", "_") & ".dat")
+                        Str = ("\KB(eFactoring)_" & Datum_Creation.ToString("ddMMyyyy_HHmm") & "_" & Replace(strUcet, "/", "_") & ".dat")
                     Case 9
-                        Str = ("\KB_" & Datum_Creation.ToString("ddMMyyyy_hhmm") & "_" & Replace(strUcet, "/", "_") & ".kpc")
+                        Str = ("\KB_" & Datum_Creation.ToString("ddMMyyyy_HHmm") & "_" & Replace(strUcet, "/", "_") & ".kpc")
                     Case 6
-                        Str = ("\TB_" & Datum_Creation.ToString("ddMMyyyy_hhmm") & "_" & Replace(strUcet, "/", "_") & ".xml") ' Tatra Banka
+                        Str = ("\TB_" & Datum_Creation.ToString("ddMMyyyy_HHmm") & "_" & Replace(strUcet, "/", "_") & ".xml") ' Tatra Banka
                     Case 7
-                        Str = ("\VUB_" & Datum_Creation.ToString("ddMMyyyy_hhmm") & "_" & Replace(strUcet, "/", "_") & ".xml") ' VÚB banka
+                        Str = ("\VUB_" & Datum_Creation.ToString("ddMMyyyy_HHmm") & "_" & Replace(strUcet, "/", "_") & ".xml") ' VÚB banka
                     Case 8
-                        Str = ("\CSOB_" & Datum_Creation.ToString("ddMMyyyy_hhmm") & "_" & Replace(strUcet, "/", "_") & ".xml")
+                        Str = ("\CSOB_" & Datum_Creation.ToString("ddMMyyyy_HHmm") & "_" & Replace(strUcet, "/", "_") & ".xml")
                 End Select
             End If
 
