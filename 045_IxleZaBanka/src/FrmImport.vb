@@ -189,7 +189,7 @@ Public Class FrmImport
             rs = New Recordset
             ' Single quotes are doubled so a name containing an apostrophe stays inside the SQL
             ' literal.
-            rs.Open("SELECT * from BANKA_Vypisy where Soubor like '" & Replace(File, "'", "''") & "'", Core.CurrentConnection.mdCurrent.ADO,
+            rs.Open("SELECT * from BANKA_Vypisy where Soubor = '" & Replace(File, "'", "''") & "'", Core.CurrentConnection.mdCurrent.ADO,
              CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockReadOnly)
 
             ' Any matching row, even one, counts as imported.
