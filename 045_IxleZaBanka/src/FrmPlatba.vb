@@ -156,10 +156,15 @@ Public Class FrmPlatba
             If Ixleza.Controls.UI.MsgboxTranslated("Bankovní doklad není uložen. Uložit doklad nyní?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 If (ValidateForm()) Then
                     FrmPlatba_OnSaveForm()
-                    ' After this save the entry counts as stored, so later matching saves without
-                    ' asking.
-                    AddNewMode = False
-                    OpenMode = Ixleza.Controls.Enums.OpenModeList.EDIT
+                    If AddNewMode Then
+                        ' The save did not complete, so the entry is still unsaved.
+                        Cancel = True
+                    Else
+                        ' After this save the entry counts as stored, so later matching saves without
+                        ' asking.
+                        AddNewMode = False
+                        OpenMode = Ixleza.Controls.Enums.OpenModeList.EDIT
+                    End If
                 Else
                     Cancel = True
                 End If
@@ -205,6 +210,8 @@ Public Class FrmPlatba
             "WHERE ID = " & Val(iID)
 
             Sql.ExecuteNonQuery()
+            ' The row is stored now, so the reload keeps its saved currency and date.
+            AddNewMode = False
             ' Reload so the form shows the stored, trimmed values and the matching control is
             ' refreshed.
             Nacist()
