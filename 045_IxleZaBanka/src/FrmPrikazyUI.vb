@@ -12,9 +12,9 @@ Public Class FrmPrikazyUI
 
     ' Přidejte libovolný kód inicializace za volání InitializeComponent().
     With Me.Prikazy_Seznam_UI1
-      ' DateSerial rolls over out-of-range parts: in January it yields December of last year, and
-      ' 31 March yields 3 March in a non-leap year.
-      .AxFindBar1.FilterDateFrom = DateSerial(Now.Year(), Now.Month() - 1, Now.Day)
+      ' AddMonths keeps the day within the previous month: in January it yields December of last year, and
+      ' 31 March yields the last day of February.
+      .AxFindBar1.FilterDateFrom = Now.Date.AddMonths(-1)
       .AxFindBar1.FilterDateTo = Now
 
     End With
