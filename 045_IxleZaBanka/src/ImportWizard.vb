@@ -17,6 +17,7 @@ Public Class ImportWizard
     Public Item As Integer = 0
     Public Shared IsVUB As Boolean = False
     Public Shared IsKB As Boolean = False
+    Private PuvodniHlavicky() As String
 
     Public Delegate Sub SetLabelText_CallBack(ByVal Label As Ixleza.Controls.ITextEditor, ByVal Text As String)
 
@@ -26,6 +27,10 @@ Public Class ImportWizard
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        ReDim PuvodniHlavicky(Me.ListView2.Columns.Count - 1)
+        For Each ch As System.Windows.Forms.ColumnHeader In Me.ListView2.Columns
+            PuvodniHlavicky(ch.Index) = ch.Text
+        Next
         Me.NacistSeznamSouboru(SeznamVypisu, Adresar)
 
     End Sub
@@ -78,6 +83,7 @@ Public Class ImportWizard
         ' The switch reads the index after the move, so each step runs on arriving at its page:
         ' tab 1 builds and shows the statement, tab 2 saves it, and tab 3 archives the file.
         Me.UltraTabControl1.Tabs(Me.UltraTabControl1.SelectedTab.Index + 1).Selected = True
+        SetTlacitka()
         Select Case Me.UltraTabControl1.SelectedTab.Index
             Case 0
                 Me.Step1()
@@ -88,7 +94,6 @@ Public Class ImportWizard
             Case 3
                 Me.Step4()
         End Select
-        SetTlacitka()
     End Sub
 
     Private Sub ImportWizard_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -136,7 +141,7 @@ Public Class ImportWizard
 
     Private Sub Step2(pozice As Integer)
         ' pozice is the zero-based Item index into lst_Vypisy.
-        If pozice <= Me.lst_Vypisy.Items.Count Then
+        If pozice < Me.lst_Vypisy.Items.Count Then
 
             'Vytvoreni bankovniho vypisu
             Me.VP = New Vypis(Me.lst_Vypisy.Items(pozice).Text, CboFiltr.SelectedItem.DataValue)
@@ -244,6 +249,9 @@ Public Class ImportWizard
                     lvi.SubItems.Add("11")
                     lvi.SubItems.Add("12")
                     If VP.Polozky.Item(i2).UcetCislo.Length <> 0 Then
+                        For Each j As Integer In New Integer() {1, 2, 3, 6, 10}
+                            Me.ListView2.Columns.Item(j).Text = PuvodniHlavicky(j)
+                        Next
                         lvi.SubItems.Item(1).Text = .Polozky.Item(i2).UcetCislo
                         lvi.SubItems.Item(2).Text = .Polozky.Item(i2).ReferencePrikazu
 
@@ -358,10 +366,10 @@ Public Class ImportWizard
             Select Case e.Tab.Index
                 Case 0 'Vyber filtru
                     ' The position shown is one-based. For example, Item 0 of 3 files shows "1/3".
-                    Me.lbl_pozice.Text = "Aktuální soubor pro import : " & Me.lst_Vypisy.Items(Item).Text & " - " & Item + 1 & "/" & Me.lst_Vypisy.Items.Count
                     Me.TxtErr.Clear()
                     Me.BtnEnd.Text = "Dokončit"
                     SetTlacitka()
+                    Me.lbl_pozice.Text = "Aktuální soubor pro import : " & Me.lst_Vypisy.Items(Item).Text & " - " & Item + 1 & "/" & Me.lst_Vypisy.Items.Count
 
                 Case 3 'Ulozeni
                     If Item < Me.lst_Vypisy.Items.Count - 1 Then
@@ -371,7 +379,7 @@ Public Class ImportWizard
                     End If
             End Select
         Catch ex As Exception
-
+            Me.lbl_pozice.Text = ex.Message
         End Try
 
     End Sub
