@@ -28,7 +28,7 @@ Public Class PCLBankovniDoklady
         ' The ID is reserved before the form exists, and True tells the form it is a new record.
         ' Open passes False with an existing ID.
         Dim ID As Integer = Core.NETCore.Database.NewID("BANKA_Vypisy_Polozky")
-        Dim RetValue As Integer
+        Dim RetValue As Integer = ID
 
         'vytvoření a zobrazení formuláře
         Dim ipform As New FrmPlatba(ID, True)
