@@ -81,6 +81,7 @@ Public Class PCLBankovniPrikazy
                 ' The header must be written before the items, because CreateItem reads the source
                 ' account back from the order.
                 Dim IDPRikaz As Integer = Create(frmBankovniUctyVyber.grd.SelectedID, "")
+                If IDPRikaz = -1 Then Return -1
                 For Each iddoklad As Integer In IDs
                     ' Only documents whose item was written (ID > 0) are marked as included in a
                     ' payment order. Documents whose item failed keep their previous state.
