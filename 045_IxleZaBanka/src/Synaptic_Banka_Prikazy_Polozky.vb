@@ -299,7 +299,7 @@ Public Class Synaptic_Banka_Prikazy_Polozky
                     Nacist()
                 End If
             Catch ex As Exception
-
+                ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
             End Try
         Else
             MsgboxTranslated(Translator.LocalizedString(398), MsgBoxStyle.Information, Nothing, "")
