@@ -49,7 +49,7 @@ Public Class Synaptic_Banka_Vypisy
                     "     BANKA_Vypisy_Polozky.InterniPrevod, " & _
                     "     a_Ciselnik.ID as ID_Mena, " & _
                     "     BANKA_Vypisy_Polozky.ID_Kontakt, " & _
-                    "	  CASE WHEN CASE WHEN BANKA_Vypisy_Polozky.Castka <> 0 THEN abs(((100 / BANKA_Vypisy_Polozky.Castka ) * isnull(Prouctovani.Castka,0))) ELSE 0 END = 100 THEN 1 ELSE 0 END as StateValue, " & _
+                    "	  CASE WHEN CASE WHEN BANKA_Vypisy_Polozky.Castka <> 0 THEN abs(((isnull(Prouctovani.Castka,0) * 100) / BANKA_Vypisy_Polozky.Castka )) ELSE 0 END = 100 THEN 1 ELSE 0 END as StateValue, " & _
                     "     BANKA_Vypisy_Polozky.PredCisloUctuProtistrany as Ucet_Pred, " & _
                     "     BANKA_Vypisy_Polozky.ZaklCisloUctuProtistrany as Ucet_Zaklad ," & _
                     "     BANKA_Vypisy_Polozky.KodBankyProtistrany as      Ucet_Kod , " & _
@@ -385,6 +385,7 @@ Public Class Synaptic_Banka_Vypisy
                     Tisk.Tag = Val(Me.Tag)
                     Tisk.Nacist()
                     Tisk.ShowDialog()
+                    Tisk.Dispose()
 
                 Case "AK"
 
@@ -440,9 +441,9 @@ Public Class Synaptic_Banka_Vypisy
             'Uvolnění tlačítka podle toho, jestli je přiřazen kontakt k výpisu
             Try
 
-                ' A DBNull ID_Kontakt makes this comparison throw. The empty catch then leaves AK
-                ' in whatever state it had before.
-                If Grd.Selected.Rows(0).Cells("ID_Kontakt").Value > 0 Then
+                ' Appending "" turns a DBNull ID_Kontakt into an empty string, and Val gives 0 for
+                ' it, so AK is disabled for a payment without a contact.
+                If Val(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools("AK").SharedProps.Enabled = True
                 Else
                     UltraToolbarsManager1.Tools("AK").SharedProps.Enabled = False
