@@ -62,7 +62,11 @@ Public Class Tisk_Vypisy
     End Sub
 
     Private Sub BtnTisk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTisk.Click
-        Print()
+        Try
+            Print()
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        End Try
     End Sub
 
     ''' <summary>
