@@ -226,7 +226,7 @@ Public Class Vypis
         End Try
 
         'Now that we know the ID of the banking statement we save the items of the statement
-        SavePolozky(NewIDVypis)
+        If SavePolozky(NewIDVypis) = -1 Then Return -1
         Return NewIDVypis
     End Function
 
@@ -276,8 +276,6 @@ Public Class Vypis
                 End If
             End If
 
-        Catch ex As Exception
-            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             Close(dr, cmd)
         End Try
@@ -289,7 +287,7 @@ Public Class Vypis
         For TestIndex = 0 To Me.Polozky.Pocet - 1
             Try
                 If SavePolozkyTest(Me.Polozky.Item(TestIndex).UcetCislo, Me.Polozky.Item(TestIndex).UcetProtistranaCislo, Me.Polozky.Item(TestIndex).ReferenceBanky, Me.Polozky.Item(TestIndex).DatumSplatnost, Me.Polozky.Item(TestIndex).Castka, Me.Polozky.Item(TestIndex).IDTypTransakce, Polozky.Item(TestIndex)) = False Then
-                    SavePolozka(Me.Polozky.Item(TestIndex), IDVypis)
+                    If SavePolozka(Me.Polozky.Item(TestIndex), IDVypis) = -1 Then Return -1
                 Else
                     'There already is an item in the database for this line in the banking statement
                     RaiseEvent ErrorText(CStr(TestIndex + 1) & ". Položka s referencí : " & Me.Polozky.Item(TestIndex).ReferenceBanky & " na účtu : " & Me.Polozky.Item(TestIndex).UcetCislo & " již existuje a nebude importována.")
@@ -302,6 +300,7 @@ Public Class Vypis
             MainForm.GetNew.RaiseProgress(Me.Polozky.Pocet, TestIndex, "Ukládání položek výpisu...")
         Next
         MainForm.GetNew.RaiseProgress()
+        SavePolozky = 0
     End Function
     Private Function SavePolozka(Item As Polozka, IDVypis As Integer) As Integer
         Dim cmd As New SqlCommand
@@ -539,10 +538,10 @@ Public Class Vypis
         If Core.DateTime.mdDateTime.IsDateTime(Format(Me.DatumKonec, "dd.MM.yyyy")) = False Or Me.DatumKonec < "01.01.1950 00:00:01" Then
             Return e_Validate.HlavickaObsahujeChyby_DatumKonec
         End If
-        If Len(Core.Utils.UtilsString.ExtractNumbers(Me.UcetCislo, False)) < 1 And Me.IBAN.Length < 0 Then
+        If Len(Core.Utils.UtilsString.ExtractNumbers(Me.UcetCislo, False)) < 1 And Len(Me.IBAN) < 1 Then
             Return e_Validate.HlavickaObsahujeChyby_CisloUctu
         End If
-        If Len(Me.Mena.ID) = -1 Then
+        If Me.Mena.ID < 1 Then
             Return e_Validate.HlavickaObsahujeChyby_Mena
         End If
         If Me.ObratDebetPocetPolozek + Me.ObratKreditPocetPolozek <> Polozky.Pocet Then
