@@ -142,7 +142,7 @@ Public Class Zavazky
                         Me.IxlezaCaption1.Caption = "Závazky partnera: " & Core.NETCore.Partneri.Partner.Nazev(Me.iIDKontakt)
                         Me.IxlezaCaption1.Description = "Přehled závazků partnera."
                     Case TypSeznamu.Pohledavky
-                        Me.IxlezaCaption1.Caption = "Závazky & pohledávky partnera: " & Core.NETCore.Partneri.Partner.Nazev(Me.iIDKontakt)
+                        Me.IxlezaCaption1.Caption = "Pohledávky partnera: " & Core.NETCore.Partneri.Partner.Nazev(Me.iIDKontakt)
                         Me.IxlezaCaption1.Description = "Přehled pohledávek partnera."
                 End Select
             Else
@@ -150,6 +150,7 @@ Public Class Zavazky
                     Case TypSeznamu.Vse : Me.IxlezaCaption1.Caption = "Seznam závazků & pohledávek"
                     Case TypSeznamu.Zavazky : Me.IxlezaCaption1.Caption = "Seznam závazků"
                     Case TypSeznamu.ZavazkykUhrade : Me.IxlezaCaption1.Caption = "Seznam závazků k úhradě"
+                    Case TypSeznamu.PohledavkykUhrade : Me.IxlezaCaption1.Caption = "Seznam pohledávek k úhradě"
                     Case TypSeznamu.Pohledavky : Me.IxlezaCaption1.Caption = "Seznam pohledávek"
                 End Select
             End If
@@ -302,7 +303,7 @@ Public Class Zavazky
                     ' tolerance 100, Zbyva -150 passes and -80 does not.
                     If Me.iTolerance > 0 Then
                         SQLTOLERANCE = " WHERE " & _
-                            " abs(Zbyva)>=" & Me.iTolerance & " "
+                            " abs(Zbyva)>=" & Me.iTolerance.ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
                         SQLdealcision = "SELECT * from (" & SQLdealcision & ") DTBLKONTAKT " & SQLTOLERANCE
                     End If
 
@@ -707,7 +708,7 @@ Public Class Zavazky
                             "where Datum<='" & Format(Me.IxlezaCaption1.DateTo.AddDays(1), "dd.MM.yyyy") & " 00:00:00') DOKLADY_Uhrady GROUP BY ID_Doklad ) " & _
                             "DOKLADY_Uhrady " & _
                             " ON DOKLADY.ID=DOKLADY_Uhrady.ID_Doklad " & _
-                            "LEFT OUTER JOIN DOKLADY_Zapocty ON DOKLADY_Zapocty.ID_Doklad=DOKLADY.ID " & _
+                            "LEFT OUTER JOIN (SELECT ID_Doklad, Count(ID) as ID FROM DOKLADY_Zapocty GROUP BY ID_Doklad) DOKLADY_Zapocty ON DOKLADY_Zapocty.ID_Doklad=DOKLADY.ID " & _
                             "LEFT OUTER JOIN DOKLADY_Factoring ON DOKLADY_Factoring.ID_Doklad=DOKLADY.ID " & _
                             "LEFT OUTER JOIN DOKLADY_CIS_FormyUhrady ON DOKLADY.ID_FormaUhrady=DOKLADY_CIS_FormyUhrady.ID " & _
                             "LEFT OUTER JOIN DOKLADY_CIS_Typy ON DOKLADY_CIS_Typy.ID=DOKLADY.ID_TypDokladu " & _
@@ -733,7 +734,7 @@ Public Class Zavazky
             ' through, since abs(Zbyva) is never negative.
             If Me.iTolerance <> 0 Then
                 SQLTOLERANCE = " WHERE " & _
-                    " abs(Zbyva)>=" & Me.iTolerance & " "
+                    " abs(Zbyva)>=" & Me.iTolerance.ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
 
                 SQLdealcision = "SELECT * from (" & SQLdealcision & ") DTBLKONTAKT " & SQLTOLERANCE
             End If
