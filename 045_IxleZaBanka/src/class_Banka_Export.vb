@@ -17,11 +17,11 @@ Public Class class_Banka_Export
         iIDPrikaz = IDPrikaz
         iBanka = Banka
 
-        ' Only ZivnoBanka produces a file. The name carries the day and hhmm of the current time,
+        ' Only ZivnoBanka produces a file. The name carries the day and HHmm of the current time,
         ' and any other bank value writes nothing.
         Select Case Banka
             Case Banky.ZivnoBanka
-                Export_Zivnobanka(Umisteni & "\" & "ZivnoBanka_export_" & Format(Now, "ddMMyyyy_hhmm") & ".txt")
+                Export_Zivnobanka(Umisteni & "\" & "ZivnoBanka_export_" & Format(Now, "ddMMyyyy_HHmm") & ".txt")
         End Select
     End Sub
     '<summary>
@@ -69,92 +69,100 @@ Public Class class_Banka_Export
             ' One output line per order item.
             rsTmp.Open("SELECT * from BANKA_Prikazy_Polozky where ID_Prikaz=" & iIDPrikaz, Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
-            While Not rsTmp.EOF
+            Try
+                While Not rsTmp.EOF
 
-                Try
-                    With Core.NETCore.Partneri.Partner.PartnerInfo(CInt(Val(rsTmp.Fields("ID_Kontakt").Value & "")), Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
-                        ' Name and address are cut to 30 characters here and padded to 35 below.
-                        sNazev = Strings.Left(.NazevFirmy & "", 30)
-                        sUlice = Strings.Left(.Adresa_Ulice & "", 30)
-                        sMesto = Strings.Left(.Adresa_Mesto & "", 30)
-                        sPSC = Strings.Left(.Adesa_PSC & "", 30)
+                    sNazev = ""
+                    sUlice = ""
+                    sMesto = ""
+                    sPSC = ""
 
-                    End With
-                Catch ex As Exception
-                    'nedohledan, ale to je zcela jedno...
-                End Try
+                    Try
+                        With Core.NETCore.Partneri.Partner.PartnerInfo(CInt(Val(rsTmp.Fields("ID_Kontakt").Value & "")), Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
+                            ' Name and address are cut to 30 characters here and padded to 35 below.
+                            sNazev = Strings.Left(.NazevFirmy & "", 30)
+                            sUlice = Strings.Left(.Adresa_Ulice & "", 30)
+                            sMesto = Strings.Left(.Adresa_Mesto & "", 30)
+                            sPSC = Strings.Left(.Adesa_PSC & "", 30)
 
-                ' Only digits are kept from each part of the target account.
-                sCilovyUcetPredcisli = Core.Utils.UtilsString.ExtractNumbers(Trim(rsTmp.Fields("Cil_Ucet_Predcisli").Value & ""), False)
-                sCilovyUcetCislo = Core.Utils.UtilsString.ExtractNumbers(Trim(rsTmp.Fields("Cil_Ucet_Cislo").Value & ""), False)
-                sCilovyUcetKodBanky = Core.Utils.UtilsString.ExtractNumbers(Trim(rsTmp.Fields("Cil_Ucet_KodBanky").Value & ""), False)
+                        End With
+                    Catch ex As Exception
+                        'nedohledan, ale to je zcela jedno...
+                    End Try
 
-                dCastka = Core.NETCore.Database.cSysnum(rsTmp.Fields("Castka").Value & "")
-                sKonstSymbol = Trim(rsTmp.Fields("KonstantniSymbol").Value & "")
-                sVarSymbol = Trim(rsTmp.Fields("VariabilniSymbol").Value & "")
-                sSpecifSymbol = Trim(rsTmp.Fields("SpecifickySymbol").Value & "")
+                    ' Only digits are kept from each part of the target account.
+                    sCilovyUcetPredcisli = Core.Utils.UtilsString.ExtractNumbers(Trim(rsTmp.Fields("Cil_Ucet_Predcisli").Value & ""), False)
+                    sCilovyUcetCislo = Core.Utils.UtilsString.ExtractNumbers(Trim(rsTmp.Fields("Cil_Ucet_Cislo").Value & ""), False)
+                    sCilovyUcetKodBanky = Core.Utils.UtilsString.ExtractNumbers(Trim(rsTmp.Fields("Cil_Ucet_KodBanky").Value & ""), False)
 
-                sCisloPrikazu = ""
+                    dCastka = Core.NETCore.Database.cSysnum(rsTmp.Fields("Castka").Value & "")
+                    sKonstSymbol = Trim(rsTmp.Fields("KonstantniSymbol").Value & "")
+                    sVarSymbol = Trim(rsTmp.Fields("VariabilniSymbol").Value & "")
+                    sSpecifSymbol = Trim(rsTmp.Fields("SpecifickySymbol").Value & "")
 
-                sPoznamka = Strings.Left(Strings.Trim(rsTmp.Fields("Poznamka").Value & ""), 35)
+                    sCisloPrikazu = ""
 
-                Try
+                    sPoznamka = Strings.Left(Strings.Trim(rsTmp.Fields("Poznamka").Value & ""), 35)
 
-                    Dim sNazevPad As String = Core.Utils.UtilsString.Normalize(sNazev & " ", True).PadRight(35, " ")
-                    Dim sUlicePad As String = Core.Utils.UtilsString.Normalize(sUlice & " ", True).PadRight(35, " ")
-                    Dim sMestoPad As String = Core.Utils.UtilsString.Normalize(sMesto & " ", True).PadRight(35, " ")
-                    Dim sPSCPad As String = Core.Utils.UtilsString.Normalize(sPSC & " ", True).PadRight(35, " ")
-                    ' Four 35-character blocks in order: name, street, city, postal code.
-                    sZapis &= Core.Utils.UtilsString.Normalize(sNazev & " ", True).PadRight(35, " ")
-                    sZapis &= Core.Utils.UtilsString.Normalize(sUlice & " ", True).PadRight(35, " ")
-                    sZapis &= Core.Utils.UtilsString.Normalize(sMesto & " ", True).PadRight(35, " ")
-                    sZapis &= Core.Utils.UtilsString.Normalize(sPSC & " ", True).PadRight(35, " ")
+                    Try
 
-                Catch ex As Exception
-                    Dim s As String = " "
+                        Dim sNazevPad As String = Core.Utils.UtilsString.Normalize(sNazev & " ", True).PadRight(35, " ")
+                        Dim sUlicePad As String = Core.Utils.UtilsString.Normalize(sUlice & " ", True).PadRight(35, " ")
+                        Dim sMestoPad As String = Core.Utils.UtilsString.Normalize(sMesto & " ", True).PadRight(35, " ")
+                        Dim sPSCPad As String = Core.Utils.UtilsString.Normalize(sPSC & " ", True).PadRight(35, " ")
+                        ' Four 35-character blocks in order: name, street, city, postal code.
+                        sZapis &= Core.Utils.UtilsString.Normalize(sNazev & " ", True).PadRight(35, " ")
+                        sZapis &= Core.Utils.UtilsString.Normalize(sUlice & " ", True).PadRight(35, " ")
+                        sZapis &= Core.Utils.UtilsString.Normalize(sMesto & " ", True).PadRight(35, " ")
+                        sZapis &= Core.Utils.UtilsString.Normalize(sPSC & " ", True).PadRight(35, " ")
 
-                    sZapis &= s.PadRight(35, " ")
-                    sZapis &= s.PadRight(35, " ")
-                    sZapis &= s.PadRight(35, " ")
-                    sZapis &= s.PadRight(35, " ")
+                    Catch ex As Exception
+                        Dim s As String = " "
 
-                    MsgBox("3")
-                End Try
+                        sZapis &= s.PadRight(35, " ")
+                        sZapis &= s.PadRight(35, " ")
+                        sZapis &= s.PadRight(35, " ")
+                        sZapis &= s.PadRight(35, " ")
+
+                        MsgBox("3")
+                    End Try
 
 
 
 
-                ' Account parts are zero-padded on the left: prefix to 6, number to 10, bank code
-                ' to 4. For example, 19 and 123456 give 000019-0000123456. Padding never shortens,
-                ' so a longer value widens the line.
-                sZapis &= sCilovyUcetPredcisli.PadLeft(6, "0") & "-"
-                sZapis &= sCilovyUcetCislo.PadLeft(10, "0") & " "
-                sZapis &= sCilovyUcetKodBanky.PadLeft(4, "0") & " "
+                    ' Account parts are zero-padded on the left: prefix to 6, number to 10, bank code
+                    ' to 4. For example, 19 and 123456 give 000019-0000123456. Padding never shortens,
+                    ' so a longer value widens the line.
+                    sZapis &= sCilovyUcetPredcisli.PadLeft(6, "0") & "-"
+                    sZapis &= sCilovyUcetCislo.PadLeft(10, "0") & " "
+                    sZapis &= sCilovyUcetKodBanky.PadLeft(4, "0") & " "
 
-                ' The amount is left-aligned in 15 characters with a dot, so 1500 gives 1500.00
-                ' followed by spaces.
-                sZapis &= Replace(Format(dCastka, "#0.00").PadRight(15, " "), ",", ".") & " "
+                    ' The amount is left-aligned in 15 characters with a dot, so 1500 gives 1500.00
+                    ' followed by spaces.
+                    sZapis &= Replace(Format(dCastka, "#0.00").PadRight(15, " "), ",", ".") & " "
 
-                sZapis &= sKonstSymbol.PadLeft(4, "0") & " "
-                sZapis &= sVarSymbol.PadLeft(10, "0") & " "
-                sZapis &= sSpecifSymbol.PadLeft(10, "0") & " "
+                    sZapis &= sKonstSymbol.PadLeft(4, "0") & " "
+                    sZapis &= sVarSymbol.PadLeft(10, "0") & " "
+                    sZapis &= sSpecifSymbol.PadLeft(10, "0") & " "
 
-                'zmena 27.11.2013 podle nového požadavku má jít v tuto chvíli datum č1/
-                sZapis &= Format(dDatum, "yyyyMMdd") & " "
-                ' sCisloPrikazu is set to empty for every item, so this field is 16 spaces.
-                sZapis &= sCisloPrikazu.PadRight(16, " ") & " "
+                    'zmena 27.11.2013 podle nového požadavku má jít v tuto chvíli datum č1/
+                    sZapis &= Format(dDatum, "yyyyMMdd") & " "
+                    ' sCisloPrikazu is set to empty for every item, so this field is 16 spaces.
+                    sZapis &= sCisloPrikazu.PadRight(16, " ") & " "
 
-                sZapis &= sPoznamka.PadRight(35, " ") & " "
-                sZapis &= sZprava1.PadRight(35, " ") & " "
-                sZapis &= "".PadRight(35, " ") & " "
-                sZapis &= "".PadRight(35, " ") & " "
+                    sZapis &= sPoznamka.PadRight(35, " ") & " "
+                    sZapis &= sZprava1.PadRight(35, " ") & " "
+                    sZapis &= "".PadRight(35, " ") & " "
+                    sZapis &= "".PadRight(35, " ") & " "
 
-                ' The whole file is built in memory and written only after the last item.
-                sZapis &= vbNewLine
+                    ' The whole file is built in memory and written only after the last item.
+                    sZapis &= vbNewLine
 
-                rsTmp.MoveNext()
-            End While
-            rsTmp.Close()
+                    rsTmp.MoveNext()
+                End While
+            Finally
+                rsTmp.Close()
+            End Try
 
 
             ' CreateText overwrites an existing file with the same name.
