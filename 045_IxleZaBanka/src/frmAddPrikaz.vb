@@ -309,8 +309,8 @@ Public Class frmAddPrikaz
     End Function
 
     ''' <summary>
-    ''' Returns True when the document has no linked items. Each linked document must be paid, and
-    ''' the document itself must be of kind 8. Any other combination, or an error, returns False.
+    ''' Returns True when the document has no linked items or is not of kind 8. For kind 8, each
+    ''' linked document must be paid. Any other combination, or an error, returns False.
     ''' </summary>
     Private Function Test_JsouVsechnyDokladyDobropisuUhrazeny(ByVal IDDoklad As Int32) As Boolean
 
@@ -335,7 +335,7 @@ Public Class frmAddPrikaz
             drData = SQLCMD.ExecuteReader
 
             While drData.Read
-                If NETCore.Doklady.UniversalController.Castka(Val(drData("ID_Doklad") & "")).Uhrada = NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno And Val(drData("ID_DruhDokladu") & "") = 8 Then
+                If Val(drData("ID_DruhDokladu") & "") <> 8 OrElse NETCore.Doklady.UniversalController.Castka(Val(drData("ID_Doklad") & "")).Uhrada = NETCore.Doklady.UniversalController.StavDokladu.Uhrazeno Then
                     'OK
                 Else
                     Return False
