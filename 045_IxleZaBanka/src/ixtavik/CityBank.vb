@@ -308,8 +308,8 @@ Namespace ixtavik
         Private Function makePrikaz() As String
 
             ' Fields are appended in a fixed order, each quoted and followed by a comma, except
-            ' the last. A required value that fails its check adds nothing to the line, not even
-            ' its separator.
+            ' the last. A required value that fails its check raises an ArgumentException, so no
+            ' line is written.
             Dim szRetText As String = ""
 
             ' kod platby + poradove cislo pozadavku
@@ -320,6 +320,8 @@ Namespace ixtavik
                 ' is, up to 999.
                 szRetText &= sPrikaz.i_id_transakce.ToString() + ",""" + Core.Utils.UtilsNumeric.FormatLong(iPoradiPrikazu, 3) + ""","
 
+            Else
+                Throw New ArgumentException("Transaction id or order sequence number out of range.")
             End If
 
             ' cislo debetniho uctu
@@ -328,6 +330,8 @@ Namespace ixtavik
 
                 szRetText &= """" + sPrikaz.sz_cislo_debetniho_uctu + ""","
 
+            Else
+                Throw New ArgumentException("Invalid debit account number.")
             End If
 
             ' nase reference k platbe
@@ -374,6 +378,8 @@ Namespace ixtavik
 
                 szRetText &= """" + sPrikaz.sz_cislo_uctu_prijemce + ""","
 
+            Else
+                Throw New ArgumentException("Invalid recipient account number.")
             End If
 
             ' kod banky
@@ -382,6 +388,8 @@ Namespace ixtavik
 
                 szRetText &= """" + sPrikaz.sz_kod_banky + ""","
 
+            Else
+                Throw New ArgumentException("Invalid bank code.")
             End If
 
 
@@ -502,7 +510,9 @@ Namespace ixtavik
                 ' nstaveni automatickeho idecka
                 .AutoIncrement = True
                 ' nastaveni na prave vytvarene
-                .AutoIncrementSeed = dsData.Tables("dt").Select("id = MAX(ID)")(0)(0)
+                If dsData.Tables("dt").Rows.Count > 0 Then
+                    .AutoIncrementSeed = dsData.Tables("dt").Select("id = MAX(ID)")(0)(0)
+                End If
                 ' krok o 1
                 .AutoIncrementStep = 1
                 ' kontrola unikatnosti
