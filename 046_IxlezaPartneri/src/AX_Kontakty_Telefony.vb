@@ -115,15 +115,17 @@ Public Class AX_Kontakty_Telefony
 
         End Select
 
+        Dim cmd As SqlCommand = Nothing
         Try
-            Dim cmd As New SqlCommand(SQLText, Database.Connection)
+            cmd = New SqlCommand(SQLText, Database.Connection)
             cmd.Parameters.AddWithValue("@ID", IDParam)
             Dim dt As New DataTable
             dt.Load(cmd.ExecuteReader)
             Grd.DataSource = dt
-            Database.Close(cmd)
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, MethodInfo.GetCurrentMethod)
+        Finally
+            If cmd IsNot Nothing Then Database.Close(cmd)
         End Try
 
         ' This runs even when loading failed, so the buttons always match the current selection.
@@ -316,7 +318,7 @@ Public Class AX_Kontakty_Telefony
         ' here.
         If iIDTypKarty <> cnt_TypKarty.cnt_KartaFirmy Then Exit Sub
 
-        Partner.AddKontakt(iIDKarta, Kontakt, 421)
+        Partner.AddKontakt(iIDKarta, Kontakt, ID_Typ)
 
     End Sub
 
