@@ -350,6 +350,7 @@ Public Class AX_Kontakty_Telefony_Full
                 Edit_Konatkt()
             End If
         Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
@@ -357,7 +358,7 @@ Public Class AX_Kontakty_Telefony_Full
     Public Sub Add_Kontakt(ByVal ID_Typ As Integer, ByVal Kontakt As String)
         ' A blank or whitespace-only contact is not stored.
         If Trim(Kontakt) = "" Then Exit Sub
-        NETCore.Partneri.Partner.AddKontakt(iIDPartner, Kontakt, 421)
+        NETCore.Partneri.Partner.AddKontakt(iIDPartner, Kontakt, ID_Typ)
     End Sub
 
     Public Sub Add_Konatkt()
@@ -373,11 +374,13 @@ Public Class AX_Kontakty_Telefony_Full
         ' Only head-office rows can be edited here, because branch and person contacts belong to
         ' other records. A row must be selected, since Item(0) is read without a check.
         If Grd.Selected.Rows.Item(0).Band.Key <> "SIDLO" Then Exit Sub
-        Dim rad As Integer
+        Dim rad As Integer = Val(Grd.Selected.Rows.Item(0).Cells("ID").Value)
         Dim AddForm As New Add_Kontakt(Grd.SelectedID, iIDPartner, -1, AX_Kontakty_Telefony.cnt_TypKarty.cnt_KartaFirmy, False)
         If AddForm.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             Nacist()
-            Grd.Rows(rad).Selected = True
+            For Each r As UltraGridRow In Grd.Rows(0).ChildBands("SIDLO").Rows
+                If Val(r.Cells("ID").Value) = rad Then r.Selected = True
+            Next
         End If
     End Sub
 
@@ -422,6 +425,7 @@ Public Class AX_Kontakty_Telefony_Full
                 ' The number dialled is ObsahKontaktu_Unicode, not the Kontakt display text that
                 ' may carry a "Popis - " prefix. Appending "" turns a null IDZakaznik into an
                 ' empty string, which Val reads as 0.
+                If Grd.Selected.Rows.Item(0).Band.Key = "TOPINFO" Then Exit Sub
                 Kontakt = Grd.Selected.Rows.Item(0).Cells("ObsahKontaktu_Unicode").Value
                 If Kontakt.Length > 0 Then  'automaticky zavolani z cisleniku
                     PBX.UI.RequestDialNumber(PBX.UI.CurrentUserLine, Kontakt, Val(Grd.Selected.Rows.Item(0).Cells("IDZakaznik").Value & ""))
