@@ -23,18 +23,21 @@ Public Class Add_Cenik_Polozka
             lblMena.Text = Core.NETCore.WorldRegions.Currency.Currency(Core.NETCore.Partneri.Partner.IDCurrencyPriceList(iIDPartner)).Zkratka
             Dim Cmd As New SqlClient.SqlCommand("SELECT Cizi_Kod,Cizi_Nazev,Cena,ID_Mena, Znacka,MinMnozstvi, Prefix from SYSTEM_Kontakty_Cenik where ID=" & ID, Core.NETCore.Database.Connection)
             Dim rs As SqlClient.SqlDataReader = Cmd.ExecuteReader
-            ' If no row matches ID, the fields keep their designer texts ("BBB", "000000 0000").
-            If rs.Read Then
-                TxtCiziKod.Text = Trim(rs("Cizi_Kod") & "")
-                nm_Cena.Value = cSysnum(rs("Cena") & "")
-                txtZnacka.Text = Trim(rs("Znacka") & "")
-                txtPrefix.Text = Trim(rs("Prefix") & "")
-                nmMinOdber.Value = cSysnum(rs("MinMnozstvi") & "")
-                ' A stored minimum quantity of 0 is shown as 1.
-                If nmMinOdber.Value = 0 Then nmMinOdber.Value = 1.0
-                txtNazev.Text = Trim(rs("Cizi_Nazev") & "")
-            End If
-            Core.NETCore.Database.Close(rs, Cmd)
+            Try
+                ' If no row matches ID, the fields keep their designer texts ("BBB", "000000 0000").
+                If rs.Read Then
+                    TxtCiziKod.Text = Trim(rs("Cizi_Kod") & "")
+                    nm_Cena.Value = cSysnum(rs("Cena") & "")
+                    txtZnacka.Text = Trim(rs("Znacka") & "")
+                    txtPrefix.Text = Trim(rs("Prefix") & "")
+                    nmMinOdber.Value = cSysnum(rs("MinMnozstvi") & "")
+                    ' A stored minimum quantity of 0 is shown as 1.
+                    If nmMinOdber.Value = 0 Then nmMinOdber.Value = 1.0
+                    txtNazev.Text = Trim(rs("Cizi_Nazev") & "")
+                End If
+            Finally
+                Core.NETCore.Database.Close(rs, Cmd)
+            End Try
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
