@@ -8,6 +8,7 @@ Public Class Add_Kontakt
   Dim iIDTypKarty As AX_Kontakty_Telefony.cnt_TypKarty = AX_Kontakty_Telefony.cnt_TypKarty.cnt_KartaFirmy 'ID typu karty zákazníka
   Dim iAddNewMode As Boolean = False 'příznak, že se jedná o přídání nového kontaktu
   Dim Loaded As Boolean = False
+  Dim Ulozeno As Boolean = False 'příznak, že poslední uložení proběhlo
 
   ''' <summary>
   ''' Nacist runs before Loaded is set, so value changes raised while the combos are filled do not
@@ -75,21 +76,24 @@ Public Class Add_Kontakt
           sqlSelect = New System.Data.SqlClient.SqlCommand("SELECT * from SYSTEM_Kontakty_Osoby_SeznamKontaktu where ID=" & ID, Database.Connection)
       End Select
       Dim SqlidrKontakty As System.Data.SqlClient.SqlDataReader = sqlSelect.ExecuteReader()
-      If SqlidrKontakty.Read() Then
-        ' Both lists are filled with the stored TypKontaktuID so either one can preselect it.
-        ' Appending "" before Val turns a DBNull into 0.
-        Core.NETCore.Partneri.UI.FillListOfBaseContactTypes(Me.cboTypZakladni, Val(SqlidrKontakty("TypKontaktuID") & ""))
-        Ciselnik.FillList(31, CboTypKontaktu, 1, Val(SqlidrKontakty("TypKontaktuID") & ""), False, " ", Core.CoreOld.enums_CntrSortType.cnt_SortNone, Core.CoreOld.enums_CntrSortOrder.cnt_SortAscending)
-        cboKontakt.Text = Trim(SqlidrKontakty("ObsahKontaktu") & "")
-        TxtPoznamka.Text = Trim(SqlidrKontakty("Popis") & "")
-        ' Only a stored value of exactly 1 checks a box; null, 0 or any other value leaves it
-        ' unchecked.
-        ChkHlavni.Checked = IIf(Val(SqlidrKontakty("Je_Hlavni") & "") = 1, True, False)
-        chkObchod.Checked = IIf(Val(SqlidrKontakty("TypO") & "") = 1, True, False)
-        chkAdministrativa.Checked = IIf(Val(SqlidrKontakty("TypA") & "") = 1, True, False)
-        chkTechnicky.Checked = IIf(Val(SqlidrKontakty("TypT") & "") = 1, True, False)
-      End If
-      Database.Close(SqlidrKontakty, sqlSelect)
+      Try
+          If SqlidrKontakty.Read() Then
+            ' Both lists are filled with the stored TypKontaktuID so either one can preselect it.
+            ' Appending "" before Val turns a DBNull into 0.
+            Core.NETCore.Partneri.UI.FillListOfBaseContactTypes(Me.cboTypZakladni, Val(SqlidrKontakty("TypKontaktuID") & ""))
+            Ciselnik.FillList(31, CboTypKontaktu, 1, Val(SqlidrKontakty("TypKontaktuID") & ""), False, " ", Core.CoreOld.enums_CntrSortType.cnt_SortNone, Core.CoreOld.enums_CntrSortOrder.cnt_SortAscending)
+            cboKontakt.Text = Trim(SqlidrKontakty("ObsahKontaktu") & "")
+            TxtPoznamka.Text = Trim(SqlidrKontakty("Popis") & "")
+            ' Only a stored value of exactly 1 checks a box; null, 0 or any other value leaves it
+            ' unchecked.
+            ChkHlavni.Checked = IIf(Val(SqlidrKontakty("Je_Hlavni") & "") = 1, True, False)
+            chkObchod.Checked = IIf(Val(SqlidrKontakty("TypO") & "") = 1, True, False)
+            chkAdministrativa.Checked = IIf(Val(SqlidrKontakty("TypA") & "") = 1, True, False)
+            chkTechnicky.Checked = IIf(Val(SqlidrKontakty("TypT") & "") = 1, True, False)
+          End If
+      Finally
+        Database.Close(SqlidrKontakty, sqlSelect)
+      End Try
     Catch ex As Exception
       ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
     Finally
@@ -103,7 +107,7 @@ Public Class Add_Kontakt
   ''' </summary>
   Private Sub SetButtonLayout()
 
-    If Me.cboTypZakladni.SelectedItem.DataValue < 1 Then
+    If Me.cboTypZakladni.SelectedItem Is Nothing OrElse Me.cboTypZakladni.SelectedItem.DataValue < 1 Then
       Me.CboTypKontaktu.Visible = True
     Else
       Me.CboTypKontaktu.Visible = False
@@ -137,11 +141,13 @@ Public Class Add_Kontakt
 
       Dim sqlCommand As New SqlClient.SqlCommand(sSql, Database.Connection)
       Dim dr As SqlClient.SqlDataReader = sqlCommand.ExecuteReader()
-
-      While dr.Read()
-        cboKontakt.Items.Add(dr("ID"), dr("Kontakt"))
-      End While
-      Database.Close(dr, sqlCommand)
+      Try
+        While dr.Read()
+          cboKontakt.Items.Add(dr("ID"), dr("Kontakt"))
+        End While
+      Finally
+        Database.Close(dr, sqlCommand)
+      End Try
 
     Catch ex As Exception
       ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
@@ -154,6 +160,7 @@ Public Class Add_Kontakt
   ''' is below 1, else the base type.
   ''' </summary>
   Sub Ulozit()
+    Ulozeno = False
     Try
       Dim KontaktTyp As Integer = -1
 
@@ -193,6 +200,7 @@ Public Class Add_Kontakt
           sqlSelect.ExecuteNonQuery()
           Database.Close(sqlSelect)
       End Select
+      Ulozeno = True
     Catch ex As Exception
       ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
     End Try
@@ -201,9 +209,10 @@ Public Class Add_Kontakt
 
   Private Sub BtnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnOK.Click
 
-    ' Ulozit handles its own errors and does not rethrow, so the dialog still closes with OK after
-    ' a failed save.
+    ' Ulozit handles its own errors and does not rethrow; after a failed save the dialog stays
+    ' open.
     Ulozit()
+    If Not Ulozeno Then Exit Sub
 
     ' DialogResult must be OK before Close so FormClosing keeps the newly added record.
     Me.DialogResult = Windows.Forms.DialogResult.OK
