@@ -24,10 +24,12 @@ Public Class Add_Minicross_Polozka
     End Sub
     Private Sub Nacist()
 
+        Dim sqlCmD As SqlClient.SqlCommand = Nothing
+        Dim sqlreader As SqlClient.SqlDataReader = Nothing
         Try
 
-            Dim sqlCmD As New SqlClient.SqlCommand("SELECT * from SYSTEM_Kontakty_Cross where ID=" & ID, Core.NETCore.Database.Connection)
-            Dim sqlreader As SqlClient.SqlDataReader = sqlCmD.ExecuteReader
+            sqlCmD = New SqlClient.SqlCommand("SELECT * from SYSTEM_Kontakty_Cross where ID=" & ID, Core.NETCore.Database.Connection)
+            sqlreader = sqlCmD.ExecuteReader
             If sqlreader.Read Then
                 ' A NULL product ID reads as 0, not -1.
                 CtlProductGroup1.IDSkupina = CInt(Val(sqlreader("ID_Produkt") & ""))
@@ -51,9 +53,10 @@ Public Class Add_Minicross_Polozka
                 If Not (IsDBNull(sqlreader("DateUpdated"))) Then lblZmeneno.Text = Format(sqlreader("DateUpdated"), "dd.MM.yyyy HH:mm:ss") & " (" & Core.NETCore.Users.User.JmenoUzivatele(CInt(sqlreader("IDUserUpdated")), "") & ")" Else lblZmeneno.Text = "?"
 
             End If
-            Core.NETCore.Database.Close(sqlreader, sqlCmD)
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            If sqlCmD IsNot Nothing Then Core.NETCore.Database.Close(sqlreader, sqlCmD)
         End Try
     End Sub
 
@@ -142,7 +145,7 @@ Public Class Add_Minicross_Polozka
     Private Sub Add_Minicross_Polozka_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.DialogResult = System.Windows.Forms.DialogResult.OK Then
             If ValidateForm() = True Then
-                UlozitPolozku()
+                If UlozitPolozku() = False Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
