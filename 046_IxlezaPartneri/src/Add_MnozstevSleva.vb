@@ -144,7 +144,9 @@ Public Class Add_MnozstevSleva
     End Sub
 
     Private Sub nm_Sleva_ValueChanged(sender As Object, e As EventArgs) Handles nm_Sleva.ValueChanged
-        GetCenaAktual()
+        If OptSleva.Checked Then
+            GetCenaAktual()
+        End If
 
     End Sub
 
