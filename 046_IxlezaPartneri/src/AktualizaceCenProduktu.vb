@@ -38,18 +38,21 @@ Public Class AktualizaceCenProduktu
             Application.DoEvents()
             Cursor = Cursors.WaitCursor
             Core.NETCore.UserInterface.MainForm.GetNew().SetCursor(Cursors.WaitCursor)
-            Application.DoEvents()
-            If chkVytvoritKartyProduktu.Checked Then
-                Core.NETCore.Ceny.Prodejni.Produktove.VytvoritKartyProduktu(ID, True)
-            End If
-            If chkResetPrices.Checked Then
-                Core.NETCore.Partneri.Dodavatel.Cenik.VynulovatPevneNakupniCeny(ID)
-            End If
-            Core.NETCore.Partneri.Dodavatel.Cenik.PrepocetProduktu(ID, nm_Kurz.Value, chkPrepsatZamcene.Checked, False, chkPrepsatSkladem.Checked, nmCenikProcenta.Value)
-            Application.DoEvents()
-            Cursor = Cursors.Default
-            Core.NETCore.UserInterface.MainForm.GetNew().SetCursor(Cursors.Default)
-            Application.DoEvents()
+            Try
+                Application.DoEvents()
+                If chkVytvoritKartyProduktu.Checked Then
+                    Core.NETCore.Ceny.Prodejni.Produktove.VytvoritKartyProduktu(ID, True)
+                End If
+                If chkResetPrices.Checked Then
+                    Core.NETCore.Partneri.Dodavatel.Cenik.VynulovatPevneNakupniCeny(ID)
+                End If
+                Core.NETCore.Partneri.Dodavatel.Cenik.PrepocetProduktu(ID, nm_Kurz.Value, chkPrepsatZamcene.Checked, False, chkPrepsatSkladem.Checked, nmCenikProcenta.Value)
+            Finally
+                Application.DoEvents()
+                Cursor = Cursors.Default
+                Core.NETCore.UserInterface.MainForm.GetNew().SetCursor(Cursors.Default)
+                Application.DoEvents()
+            End Try
         End If
     End Sub
 
