@@ -147,13 +147,15 @@ Public Class BankovniUcty
 
         'upravit bankovni ucet
         Dim pBucet As New Ixleza.Partneri.BankovniUcty_edit(IDBucet, iIDPartner, False)
-        ' The selection is restored by row position, not by ID. After the reload a different
-        ' account can sit at that index.
-        Dim IndexBucet As Integer = Val(Grd.Selected.Rows(0).Index)
-
+        ' The selection is restored by ID after the reload, because the row order can change.
         If pBucet.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Nacist()
-            Grd.Rows(IndexBucet).Selected = True
+            For Each r As UltraGridRow In Grd.Rows
+                If CInt(r.Cells("ID").Value) = IDBucet Then
+                    r.Selected = True
+                    Exit For
+                End If
+            Next
         End If
     End Sub
 
@@ -191,6 +193,7 @@ Public Class BankovniUcty
             End Select
 
         Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
