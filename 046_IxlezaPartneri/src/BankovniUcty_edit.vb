@@ -15,6 +15,7 @@ Public Class BankovniUcty_edit
 #Region "Declarations"
     Private iIDKontakt As Integer = -1
     Dim AddNewMode As Boolean = False
+    Private bUlozeno As Boolean = False
 #End Region
 
 #Region "Constructor"
@@ -101,15 +102,16 @@ Public Class BankovniUcty_edit
         Dim cmd As SqlCommand
         Dim iHlavni, iOvereny As Integer
         Dim iTypUctu As Integer
+        Dim tran As SqlTransaction = Nothing
+        bUlozeno = False
         Try
+            tran = Database.Connection.BeginTransaction()
             If Me.ChkHlavni.Checked Then
                 ' Clears the main flag on every account of the contact before this one is saved,
-                ' so at most one account per contact stays main. The two updates are separate
-                ' commands, so if the second one fails, none of the contact's accounts is left
-                ' main.
-                cmd = New SqlCommand("UPDATE  SYSTEM_Kontakty_CislaUctu SET Je_Hlavni=0 where KontaktID=" & iIDKontakt, Database.Connection)
+                ' so at most one account per contact stays main. Both updates run in one
+                ' transaction, so if the second one fails, the first is rolled back.
+                cmd = New SqlCommand("UPDATE  SYSTEM_Kontakty_CislaUctu SET Je_Hlavni=0 where KontaktID=" & iIDKontakt, tran.Connection, tran)
                 cmd.ExecuteNonQuery()
-                Database.Close(cmd)
             End If
 
             If Me.OptTuzemUcet.Checked Then
@@ -145,7 +147,7 @@ Public Class BankovniUcty_edit
                                  ", TypUctu=" & iTypUctu & _
                                  ", Je_Hlavni=" & iHlavni & _
                                  ", Je_Overeny=" & iOvereny & _
-                                 " where  ID = " & Me.ID, Database.Connection)
+                                 " where  ID = " & Me.ID, tran.Connection, tran)
             cmd.Parameters.AddWithValue("@Predcisli", Me.TxtPredcisli.Text)
             cmd.Parameters.AddWithValue("@CisloUctuText", UtilsString.Normalize(Me.TxtUcet.Text))
             ' Inner spaces are removed as well, so "0800 " and "08 00" are both stored as "0800".
@@ -156,8 +158,11 @@ Public Class BankovniUcty_edit
             cmd.Parameters.AddWithValue("@Iban", Trim(Me.TxtIban.Text).Replace(" ", ""))
             cmd.Parameters.AddWithValue("@Poznamka", Trim(Me.TxtPoznamka.Text))
             cmd.ExecuteNonQuery()
+            tran.Commit()
             Database.Close(cmd)
+            bUlozeno = True
         Catch ex As Exception
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             Call Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
     End Sub
@@ -166,9 +171,10 @@ Public Class BankovniUcty_edit
         Select Case Me.DialogResult
             Case Windows.Forms.DialogResult.OK
                 ' A failed validation cancels the close, so the dialog stays open. Errors inside
-                ' Ulozit are only reported, and the dialog still closes with OK.
+                ' Ulozit are reported and also keep the dialog open.
                 If ValidateForm() Then
                     Ulozit()
+                    If Not bUlozeno Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
