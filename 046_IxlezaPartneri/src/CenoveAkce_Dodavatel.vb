@@ -113,11 +113,11 @@ Public Class CenoveAkce_Dodavatel
     End Sub
 
     Private Sub Set_Tlacitka()
-        ' With no rows selected, neither branch runs, so the buttons keep their previous state.
+        ' With no rows or several rows selected, the buttons are disabled.
         If Grd.Selected.Rows.Count = 1 Then
             Me.UltraToolbarsManager1.Tools("Unlock").SharedProps.Enabled = True
             Me.UltraToolbarsManager1.Tools("Lock").SharedProps.Enabled = True
-        ElseIf Grd.Selected.Rows.Count > 1 Then
+        Else
             Me.UltraToolbarsManager1.Tools("Unlock").SharedProps.Enabled = False
             Me.UltraToolbarsManager1.Tools("Lock").SharedProps.Enabled = False
         End If
@@ -152,7 +152,7 @@ Public Class CenoveAkce_Dodavatel
                     NETCore.Exporting.DataExporter.ExportGrid(Me.Grd)
             End Select
         Catch ex As Exception
-
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
     End Sub
 
