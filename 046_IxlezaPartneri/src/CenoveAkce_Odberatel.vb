@@ -127,12 +127,12 @@ Public Class CenoveAkce_Odberatel
     End Sub
 
     Private Sub Set_Tlacitka()
-        ' With no row selected neither branch runs, so the buttons keep their last state.
+        ' The buttons are enabled only when exactly one row is selected.
         If Me.Grd.Selected.Rows.Count = 1 Then
             UltraToolbarsManager1.Tools.Item("Unlock").SharedProps.Enabled = True
             UltraToolbarsManager1.Tools.Item("Lock").SharedProps.Enabled = True
             UltraToolbarsManager1.Tools.Item("Default").SharedProps.Enabled = True
-        ElseIf Me.Grd.Selected.Rows.Count > 1 Then
+        Else
             UltraToolbarsManager1.Tools.Item("Unlock").SharedProps.Enabled = False
             UltraToolbarsManager1.Tools.Item("Lock").SharedProps.Enabled = False
             UltraToolbarsManager1.Tools.Item("Default").SharedProps.Enabled = False
@@ -150,10 +150,10 @@ Public Class CenoveAkce_Odberatel
 
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
         If Me.iIDOdberatel = -1 Then
-            ' In picker mode the selected row is read before the tool key is checked, so every
-            ' tool here needs one selected row.
-            Me.iIDAkce = Me.Grd.Selected.Rows.Item(0).Cells("ID").Value
+            ' In picker mode the selected row is read before the tool key is checked; with no
+            ' selected row no tool here does anything.
             Try
+                Me.iIDAkce = Me.Grd.Selected.Rows.Item(0).Cells("ID").Value
                 Select Case e.Tool.Key
                     Case "Unlock"
                         Me.iStavAkce = StavAkce.Povoleno
@@ -200,7 +200,7 @@ Public Class CenoveAkce_Odberatel
                         Core.NETCore.Exporting.DataExporter.ExportGrid(Me.Grd)
                 End Select
             Catch ex As Exception
-
+                Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
             End Try
         End If
 
