@@ -150,9 +150,9 @@ Public Class Dodavatele_Priorita
 
             If Grd.Selected.Rows(0).Index = 0 Then
                 UltraToolbarsManager1.Tools("Up").SharedProps.Enabled = False
-                UltraToolbarsManager1.Tools("Down").SharedProps.Enabled = True
+                UltraToolbarsManager1.Tools("Down").SharedProps.Enabled = (Grd.Rows.Count > 1)
                 UltraToolbarsManager1.Tools("ToStart").SharedProps.Enabled = False
-                UltraToolbarsManager1.Tools("ToEnd").SharedProps.Enabled = True
+                UltraToolbarsManager1.Tools("ToEnd").SharedProps.Enabled = (Grd.Rows.Count > 1)
             ElseIf Grd.Selected.Rows(0).Index = Grd.Rows.Count - 1 Then
                 UltraToolbarsManager1.Tools("Up").SharedProps.Enabled = True
                 UltraToolbarsManager1.Tools("Down").SharedProps.Enabled = False
@@ -171,16 +171,15 @@ Public Class Dodavatele_Priorita
 
     '-------------------------------
     Private Sub MoveTop()
-        ' Count+1 is above the Count..1 range that MoveUp and MoveDown assign, so after such a
-        ' renumbering this row sorts first. Other rows keep their stored priorities.
-        Grd.Selected.Rows(0).Cells("JeDodavatel_Priorita").Value = Grd.Rows.Count + 1
+        ' One above the priority of the top row, so this row sorts first. Other rows keep
+        ' their stored priorities.
+        Grd.Selected.Rows(0).Cells("JeDodavatel_Priorita").Value = CInt(Val(Grd.Rows(0).Cells("JeDodavatel_Priorita").Value & "")) + 1
         SaveSortIndex()
     End Sub
 
     Private Sub MoveEnd()
-        ' -1 is below every value that MoveUp and MoveDown assign, since those start at 1. After
-        ' such a renumbering this row sorts last.
-        Grd.Selected.Rows(0).Cells("JeDodavatel_Priorita").Value = -1
+        ' One below the priority of the bottom row, so this row sorts last.
+        Grd.Selected.Rows(0).Cells("JeDodavatel_Priorita").Value = CInt(Val(Grd.Rows(Grd.Rows.Count - 1).Cells("JeDodavatel_Priorita").Value & "")) - 1
         SaveSortIndex()
     End Sub
 
@@ -202,6 +201,8 @@ Public Class Dodavatele_Priorita
             Next
             SaveSortIndex()
         Catch ex As Exception
+            Nacist(-1)
+            Throw
 
         End Try
     End Sub
@@ -222,6 +223,8 @@ Public Class Dodavatele_Priorita
             Next
             SaveSortIndex()
         Catch ex As Exception
+            Nacist(-1)
+            Throw
 
         End Try
     End Sub
@@ -240,8 +243,8 @@ Public Class Dodavatele_Priorita
 
         ' Each row is written with its own UPDATE and there is no enclosing transaction. An
         ' exception midway leaves the earlier rows saved and skips the reload. There is no Try
-        ' here, so errors reach the caller: MoveUp and MoveDown discard them, while MoveTop and
-        ' MoveEnd report them through the ToolClick message.
+        ' here, so errors reach the caller: MoveUp and MoveDown reload and pass them on, and all
+        ' move methods report them through the ToolClick message.
         For I = 0 To Grd.Rows.Count - 1
             cSQL = New SqlClient.SqlCommand("UPDATE SYSTEM_Kontakty SET JeDodavatel_Priorita=@Priorita where ID=@ID", Database.Connection)
             cSQL.Parameters.AddWithValue("@Priorita", Val(Grd.Rows(I).Cells("JeDodavatel_Priorita").Value))
