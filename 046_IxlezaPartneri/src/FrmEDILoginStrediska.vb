@@ -21,6 +21,7 @@ Public Class FrmEDILoginStrediska
 
     Dim iIDPartner As Integer = -1
     Dim iAddNewMode As Boolean = False
+    Dim bUlozeno As Boolean = False
 
     Private Sub Nacist()
         Dim cmd As New SqlCommand
@@ -98,6 +99,7 @@ Public Class FrmEDILoginStrediska
 
     Private Sub Ulozit()
         Dim cmd As New SqlCommand
+        bUlozeno = False
 
         Try
             cmd.CommandText = "UPDATE SYSTEM_Kontakty_EDISettings SET " &
@@ -112,8 +114,10 @@ Public Class FrmEDILoginStrediska
             cmd.Parameters.AddWithValue("@Pass", txtWEB2Pass.Text)
             cmd.Connection = Core.NETCore.Database.Connection
             cmd.ExecuteNonQuery()
+            bUlozeno = True
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         Finally
             Core.NETCore.Database.Close(cmd)
@@ -167,6 +171,7 @@ Public Class FrmEDILoginStrediska
     Private Sub BtnOK_Click(sender As System.Object, e As System.EventArgs) Handles BtnOK.Click
         If Verify() Then
             Ulozit()
+            If Not bUlozeno Then Exit Sub
             ' Set to OK before Close so the FormClosing handler keeps the newly added row instead
             ' of deleting it.
             DialogResult = Windows.Forms.DialogResult.OK
