@@ -31,8 +31,8 @@ Public Class FrmKopirovatDodavatele
             'vymazani zaznamu
             Dim cmd_delete As New SqlClient.SqlCommand()
             Dim p1, p2 As Integer
-            ' Six UPDATEs are sent in one batch, one per column. If no source is picked (IDKontakt
-            ' stays -1), each subquery finds no row and the target columns become NULL.
+            ' Six UPDATEs are sent in one batch, one per column. The closing handler runs this only
+            ' with a source picked, as with none each subquery would find no row and set NULL.
             cmd_delete = New SqlClient.SqlCommand("UPDATE     SYSTEM_Kontakty SET TvorbaCen_RidiciDodavatel=(SELECT TvorbaCen_RidiciDodavatel FROM SYSTEM_Kontakty WHERE ID=" & AX_Zakaznik1.IDKontakt & ") where ID=" & Me.ID & " UPDATE     SYSTEM_Kontakty SET TvorbaCen_Podle=(SELECT TvorbaCen_Podle FROM SYSTEM_Kontakty WHERE ID=" & AX_Zakaznik1.IDKontakt & ") where ID=" & Me.ID & " UPDATE     SYSTEM_Kontakty SET TvorbaCen_zPultoveCeny=(SELECT TvorbaCen_zPultoveCeny FROM SYSTEM_Kontakty WHERE ID=" & AX_Zakaznik1.IDKontakt & ") where ID=" & Me.ID & " UPDATE     SYSTEM_Kontakty SET TvorbaCen_zNkupniCeny=(SELECT TvorbaCen_zNkupniCeny FROM SYSTEM_Kontakty WHERE ID=" & AX_Zakaznik1.IDKontakt & ") where ID=" & Me.ID & " UPDATE     SYSTEM_Kontakty SET TvorbaCen_zPevnychCen=(SELECT TvorbaCen_zPevnychCen FROM SYSTEM_Kontakty WHERE ID=" & AX_Zakaznik1.IDKontakt & ") where ID=" & Me.ID & " UPDATE     SYSTEM_Kontakty SET ID_RidiciDodavatel=(SELECT ID_RidiciDodavatel FROM SYSTEM_Kontakty WHERE ID=" & AX_Zakaznik1.IDKontakt & ") where ID=" & Me.ID & " ", Connection)
 
 
@@ -253,7 +253,7 @@ Public Class FrmKopirovatDodavatele
                 BtnOK.Enabled = False
                 ' Steps run in a fixed order: price settings, cross items, discounts, then
                 ' min/max. Each step handles its own errors.
-                If ChkZpusobVypoctuCen.Checked Then
+                If ChkZpusobVypoctuCen.Checked AndAlso AX_Zakaznik1.IDKontakt > 0 Then
                     Copy_NastaveniCen()
                 End If
                 If ChkMinicross.Checked Then
