@@ -20,35 +20,38 @@ Partial Public Class FrmNastaveniDodavatele
         Try
             Dim CMD As New SqlClient.SqlCommand("SELECT * FROM SYSTEM_Kontakty with (nolock) where ID=" & ID, Connection)
             Dim mySq As SqlClient.SqlDataReader = CMD.ExecuteReader
-            If mySq.Read Then
-                ' Appending "" turns a DBNull column into "", and Val gives 0 for it, so a null
-                ' flag loads as unchecked and a null number as 0.
-                If Val(mySq("PrintKodDod") & "") = 1 Then chkTiskCiziCislo.Checked = True Else chkTiskCiziCislo.Checked = False
-                If Val(mySq("CrossFromBarCode") & "") = 1 Then chkCrossFromBarCode.Checked = True Else chkCrossFromBarCode.Checked = False
-                ChkExportvCeniku.Checked = IIf(Val(mySq("ExportovatCenik") & "") = 1, True, False)
+            Try
+                If mySq.Read Then
+                    ' Appending "" turns a DBNull column into "", and Val gives 0 for it, so a null
+                    ' flag loads as unchecked and a null number as 0.
+                    If Val(mySq("PrintKodDod") & "") = 1 Then chkTiskCiziCislo.Checked = True Else chkTiskCiziCislo.Checked = False
+                    If Val(mySq("CrossFromBarCode") & "") = 1 Then chkCrossFromBarCode.Checked = True Else chkCrossFromBarCode.Checked = False
+                    ChkExportvCeniku.Checked = IIf(Val(mySq("ExportovatCenik") & "") = 1, True, False)
 
-                ' A missing or zero currency falls back to the main trading currency, so the combo
-                ' always gets a selection.
-                If Val(mySq("ID_MenaCenik") & "") > 0 Then
-                    Ciselnik.FillList(19, cboMenaCeniku, 2, CInt(Val(mySq("ID_MenaCenik") & "")))
-                Else
-                    Ciselnik.FillList(19, cboMenaCeniku, 2, Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
+                    ' A missing or zero currency falls back to the main trading currency, so the combo
+                    ' always gets a selection.
+                    If Val(mySq("ID_MenaCenik") & "") > 0 Then
+                        Ciselnik.FillList(19, cboMenaCeniku, 2, CInt(Val(mySq("ID_MenaCenik") & "")))
+                    Else
+                        Ciselnik.FillList(19, cboMenaCeniku, 2, Core.Setting.SettingForMenaKurz.HlavniObchodniMena)
+                    End If
+
+                    txtZkratka_Eshop.Text = Trim(mySq("JeDodavatel_ZkratkaEshop") & "")
+                    chkSkrytKdyzNeni.Checked = IIf(Val(mySq("JeDodavatel_SkrytKdyzNeni_Eshop") & "") = 1, True, False)
+                    nmIDOtherIS.Value = Val(mySq("IDOtherIS") & "")
+
+                    chkPouzivatVyrobce.Checked = IIf(Val(mySq("Dodavatel_PouzivatVyrobce") & "") = 1, True, False)
+                    chkPouzivatPrefix.Checked = IIf(Val(mySq("Dodavatel_PouzivatPrefix") & "") = 1, True, False)
+                    nmCenikProcenta.Value = cSysnum(mySq("Dodavatel_Procenta") & "")
+                    nmSnizeniCeny.Value = cSysnum(mySq("Dodavatel_Bonus") & "")
+                    chkPreferovany.Checked = IIf(Val(mySq("JeDodavatel_Preferovany") & "") = 1, True, False)
+                    CtlProstrednik.IDKontakt = CInt(Val(mySq("ID_Prostrednik") & ""))
                 End If
-
-                txtZkratka_Eshop.Text = Trim(mySq("JeDodavatel_ZkratkaEshop") & "")
-                chkSkrytKdyzNeni.Checked = IIf(Val(mySq("JeDodavatel_SkrytKdyzNeni_Eshop") & "") = 1, True, False)
-                nmIDOtherIS.Value = Val(mySq("IDOtherIS") & "")
-
-                chkPouzivatVyrobce.Checked = IIf(Val(mySq("Dodavatel_PouzivatVyrobce") & "") = 1, True, False)
-                chkPouzivatPrefix.Checked = IIf(Val(mySq("Dodavatel_PouzivatPrefix") & "") = 1, True, False)
-                nmCenikProcenta.Value = cSysnum(mySq("Dodavatel_Procenta") & "")
-                nmSnizeniCeny.Value = cSysnum(mySq("Dodavatel_Bonus") & "")
-                chkPreferovany.Checked = IIf(Val(mySq("JeDodavatel_Preferovany") & "") = 1, True, False)
-                CtlProstrednik.IDKontakt = CInt(Val(mySq("ID_Prostrednik") & ""))
-            End If
-            ' The reader is closed before the remaining loads, which all go through the same
-            ' Connection.
-            Database.Close(mySq, CMD)
+            Finally
+                ' The reader is closed before the remaining loads, which all go through the same
+                ' Connection.
+                Database.Close(mySq, CMD)
+            End Try
             CtlDeliveryTimes1.Nacist(ID, DeliveryTimeTypes._NA)
 
             nmBarCodeStart.Value = BarCodes.NeplatneZnaky_Pocatek(ID)
