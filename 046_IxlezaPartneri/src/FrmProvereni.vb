@@ -22,6 +22,7 @@ Public Class FrmProvereni
 
 
     Public Sub Ulozit()
+        If CboProvereni.SelectedItem Is Nothing Then Exit Sub
         Dim cmD As New SqlCommand("UPDATE SYSTEM_Kontakty SET ID_Provereni=" & CboProvereni.SelectedItem.DataValue & " where ID=" & iIDPartner, NETCore.Database.Connection)
         cmD.ExecuteNonQuery()
         NETCore.Database.Close(cmD)
@@ -43,9 +44,10 @@ Public Class FrmProvereni
                 Exit Sub
             End If
         Next
-        ' A stored level that is not offered, such as one above the user's clearance or 0, falls
-        ' back to the first, lowest item, and OK then saves that level.
-        CboProvereni.SelectedIndex = 0
+        ' A stored level that is not offered but within the user's clearance, such as 0, falls
+        ' back to the first, lowest item, and OK then saves that level. A level above the user's
+        ' clearance leaves nothing selected, so OK keeps the stored level.
+        If CboProvereni.Items.Count > 0 AndAlso ID <= CurrentConnection.mdCurrent.User.IDApproving Then CboProvereni.SelectedIndex = 0
     End Sub
 
 
