@@ -120,6 +120,12 @@ Public Class ImportCenik
             Me.cboObjednaciKod.Focus()
             Return False
         End If
+
+        If Val(Me.cboDodavatelCena.SelectedItem.DataValue & "") = -1 Then
+            Call Ixleza.Controls.UI.MsgboxTranslated("Zvolte nákupní cenu", MsgBoxStyle.Exclamation, Nothing, "")
+            Me.cboDodavatelCena.Focus()
+            Return False
+        End If
         Return True
     End Function
     ''' <summary>
@@ -262,8 +268,8 @@ Public Class ImportCenik
                 End If
             End While
 
-            ' The data source is closed only on this path. The GoTo jump from the loop bypasses
-            ' this line.
+            ' The data source is closed here on the normal path. After a Stop in the loop or an
+            ' error, the Finally below closes it.
             Me.CtlDataSource1.Close()
 
             Me.txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " : " & "Ukončen import diferenční databáze" & vbCrLf)
@@ -461,11 +467,16 @@ UkonceniImportu:
             Me.BtnStart.Enabled = False
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Started = False
+            Stopped = False
+            Call SetProgress()
+            Call SetTlacitka()
         Finally
             ' Runs on every exit, including exceptions thrown before UkonceniImportu is reached.
             ' It is separate from the per-session clear above, which only runs on the normal and
             ' stopped paths.
             Core.NETCore.Import.DifferencialDatabase.ClearDifferentialDatabase(-1)
+            Me.CtlDataSource1.Close()
         End Try
     End Sub
     ''' <summary>
