@@ -369,7 +369,12 @@ xxx:
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         Finally
+            CtlDataSource1.Close()
             ' Runs after success, stop and exception alike. It runs after the session-specific
             ' clear at the label, not in its place.
             Core.NETCore.Import.DifferencialDatabase.ClearDifferentialDatabase(-1)
