@@ -218,8 +218,6 @@ Public Class ImportMinicrossInfo
                 iCount += 1
             End While
 
-            Me.CtlDataSource1.Close()
-
             Me.txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " : Ukončen import položek" & vbNewLine)
             Application.DoEvents()
             Me.txtResults.AppendText("---------------------------------------------------------------------" & vbNewLine)
@@ -254,10 +252,15 @@ Public Class ImportMinicrossInfo
             Me.BtnStart.Enabled = False
 
         Catch ex As Exception
+            Me.Started = False
+            Me.Stopped = False
+            SetProgress()
+            SetTlacitka()
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             ' Runs whether the import finished, was stopped or threw.
             NETCore.Import.DifferencialDatabase.ClearDifferentialDatabase(-1)
+            Me.CtlDataSource1.Close()
         End Try
     End Sub
 
