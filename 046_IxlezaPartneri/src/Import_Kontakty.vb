@@ -158,121 +158,124 @@ Public Class Import_Kontakty
             Dim ActVal As Integer = 0
 
             CtlDataSource1.Reopen()
-            ' The loop runs on the UI thread. The stop click is only seen because SetProgress
-            ' calls Application.DoEvents after each row.
-            Do While CtlDataSource1.Data.Read
+            Try
+                ' The loop runs on the UI thread. The stop click is only seen because SetProgress
+                ' calls Application.DoEvents after each row.
+                Do While CtlDataSource1.Data.Read
 
-                ' Checked before a row is mapped, so the row already read is dropped. Rows created
-                ' so far are kept, and the session is still ended below.
-                If Stopped = True Then
-                    Stopped = False
-                    Started = False
-                    Exit Do
-                End If
+                    ' Checked before a row is mapped, so the row already read is dropped. Rows created
+                    ' so far are kept, and the session is still ended below.
+                    If Stopped = True Then
+                        Stopped = False
+                        Started = False
+                        Exit Do
+                    End If
 
-                ' These fields have no skip item and are always read. Appending "" turns DBNull
-                ' into an empty string before Trim.
-                NazevFirmy = Trim(CtlDataSource1.Data.Item(cboNazevFirmy.SelectedItem.DisplayText) & "")
-                Ulice = Trim(CtlDataSource1.Data.Item(cboUlice.SelectedItem.DisplayText) & "")
-                Mesto = Trim(CtlDataSource1.Data.Item(cboMesto.SelectedItem.DisplayText) & "")
-                PSC = Trim(CtlDataSource1.Data.Item(cboPSC.SelectedItem.DisplayText) & "")
-                ICO = Trim(CtlDataSource1.Data.Item(cboICO.SelectedItem.DisplayText) & "")
-                DIC = Trim(CtlDataSource1.Data.Item(cboDIC.SelectedItem.DisplayText) & "")
+                    ' These fields have no skip item and are always read. Appending "" turns DBNull
+                    ' into an empty string before Trim.
+                    NazevFirmy = Trim(CtlDataSource1.Data.Item(cboNazevFirmy.SelectedItem.DisplayText) & "")
+                    Ulice = Trim(CtlDataSource1.Data.Item(cboUlice.SelectedItem.DisplayText) & "")
+                    Mesto = Trim(CtlDataSource1.Data.Item(cboMesto.SelectedItem.DisplayText) & "")
+                    PSC = Trim(CtlDataSource1.Data.Item(cboPSC.SelectedItem.DisplayText) & "")
+                    ICO = Trim(CtlDataSource1.Data.Item(cboICO.SelectedItem.DisplayText) & "")
+                    DIC = Trim(CtlDataSource1.Data.Item(cboDIC.SelectedItem.DisplayText) & "")
 
-                If cboIDPartnera.SelectedItem.DataValue = "-1" Then
-                    UserID = Core.NETCore.Database.NewID("SYSTEM_Kontakty")
-                Else
-                    ' Val reads leading digits only: "12abc" gives 12, and "abc" or an empty cell
-                    ' gives 0.
-                    UserID = CInt(Val(CtlDataSource1.Data.Item(cboIDPartnera.SelectedItem.DisplayText) & ""))
-                End If
+                    If cboIDPartnera.SelectedItem.DataValue = "-1" Then
+                        UserID = Core.NETCore.Database.NewID("SYSTEM_Kontakty")
+                    Else
+                        ' Val reads leading digits only: "12abc" gives 12, and "abc" or an empty cell
+                        ' gives 0.
+                        UserID = CInt(Val(CtlDataSource1.Data.Item(cboIDPartnera.SelectedItem.DisplayText) & ""))
+                    End If
 
-                If cboStat.SelectedItem.DataValue = "-1" Then
-                    CountryId = Core.NETCore.WorldRegions.Country.CountryID
-                Else
-                    CountryId = _
-                        Core.NETCore.WorldRegions.Country.Country( _
-                            Trim(CtlDataSource1.Data.Item(cboStat.SelectedItem.DisplayText) & ""))
-                End If
+                    If cboStat.SelectedItem.DataValue = "-1" Then
+                        CountryId = Core.NETCore.WorldRegions.Country.CountryID
+                    Else
+                        CountryId = _
+                            Core.NETCore.WorldRegions.Country.Country( _
+                                Trim(CtlDataSource1.Data.Item(cboStat.SelectedItem.DisplayText) & ""))
+                    End If
 
-                If cboICDPH.SelectedItem.DataValue = "-1" Then
-                    ICDPH = ""
-                Else
-                    ICDPH = Trim(CtlDataSource1.Data.Item(cboICDPH.SelectedItem.DisplayText) & "")
-                End If
+                    If cboICDPH.SelectedItem.DataValue = "-1" Then
+                        ICDPH = ""
+                    Else
+                        ICDPH = Trim(CtlDataSource1.Data.Item(cboICDPH.SelectedItem.DisplayText) & "")
+                    End If
 
-                If cboEmail1.SelectedItem.DataValue = "-1" Then
-                    Email1 = ""
-                Else
-                    Email1 = Trim(CtlDataSource1.Data.Item(cboEmail1.SelectedItem.DisplayText) & "")
-                End If
+                    If cboEmail1.SelectedItem.DataValue = "-1" Then
+                        Email1 = ""
+                    Else
+                        Email1 = Trim(CtlDataSource1.Data.Item(cboEmail1.SelectedItem.DisplayText) & "")
+                    End If
 
-                If cboEmail2.SelectedItem.DataValue = "-1" Then
-                    Email2 = ""
-                Else
-                    Email2 = Trim(CtlDataSource1.Data.Item(cboEmail2.SelectedItem.DisplayText) & "")
-                End If
+                    If cboEmail2.SelectedItem.DataValue = "-1" Then
+                        Email2 = ""
+                    Else
+                        Email2 = Trim(CtlDataSource1.Data.Item(cboEmail2.SelectedItem.DisplayText) & "")
+                    End If
 
-                If cboTelefon1.SelectedItem.DataValue = "-1" Then
-                    Telefon1 = ""
-                Else
-                    Telefon1 = Trim(CtlDataSource1.Data.Item(cboTelefon1.SelectedItem.DisplayText) & "")
-                End If
+                    If cboTelefon1.SelectedItem.DataValue = "-1" Then
+                        Telefon1 = ""
+                    Else
+                        Telefon1 = Trim(CtlDataSource1.Data.Item(cboTelefon1.SelectedItem.DisplayText) & "")
+                    End If
 
-                If cboTelefon2.SelectedItem.DataValue = "-1" Then
-                    Telefon2 = ""
-                Else
-                    Telefon2 = Trim(CtlDataSource1.Data.Item(cboTelefon2.SelectedItem.DisplayText) & "")
-                End If
+                    If cboTelefon2.SelectedItem.DataValue = "-1" Then
+                        Telefon2 = ""
+                    Else
+                        Telefon2 = Trim(CtlDataSource1.Data.Item(cboTelefon2.SelectedItem.DisplayText) & "")
+                    End If
 
-                If cboPoznamka.SelectedItem.DataValue = "-1" Then
-                    Poznamka = ""
-                Else
-                    Poznamka = Trim(CtlDataSource1.Data.Item(cboPoznamka.SelectedItem.DisplayText) & "")
-                End If
+                    If cboPoznamka.SelectedItem.DataValue = "-1" Then
+                        Poznamka = ""
+                    Else
+                        Poznamka = Trim(CtlDataSource1.Data.Item(cboPoznamka.SelectedItem.DisplayText) & "")
+                    End If
 
-                If cboEshopLogin.SelectedItem.DataValue = "-1" Then
-                    EshopLogin = ""
-                Else
-                    EshopLogin = Trim(CtlDataSource1.Data.Item(cboEshopLogin.SelectedItem.DisplayText) & "")
-                End If
+                    If cboEshopLogin.SelectedItem.DataValue = "-1" Then
+                        EshopLogin = ""
+                    Else
+                        EshopLogin = Trim(CtlDataSource1.Data.Item(cboEshopLogin.SelectedItem.DisplayText) & "")
+                    End If
 
-                If cboEshopHeslo.SelectedItem.DataValue = "-1" Then
-                    EshopHeslo = ""
-                Else
-                    EshopHeslo = Trim(CtlDataSource1.Data.Item(cboEshopHeslo.SelectedItem.DisplayText) & "")
-                End If
+                    If cboEshopHeslo.SelectedItem.DataValue = "-1" Then
+                        EshopHeslo = ""
+                    Else
+                        EshopHeslo = Trim(CtlDataSource1.Data.Item(cboEshopHeslo.SelectedItem.DisplayText) & "")
+                    End If
 
-                ' The payer flag follows whether the chosen column's trimmed value is non-empty.
-                ' If "IČ DPH" is chosen while its column is set to not import, every row gets
-                ' False.
-                Select Case CType(OPTSloupecproPlatce.CheckedItem.DataValue, String)
-                    Case "DIC"
-                        If DIC.Length > 0 Then
-                            DPH = True
-                        Else
-                            DPH = False
-                        End If
-                    Case "ICDPH"
-                        If ICDPH.Length > 0 Then
-                            DPH = True
-                        Else
-                            DPH = False
-                        End If
-                End Select
+                    ' The payer flag follows whether the chosen column's trimmed value is non-empty.
+                    ' If "IČ DPH" is chosen while its column is set to not import, every row gets
+                    ' False.
+                    Select Case CType(OPTSloupecproPlatce.CheckedItem.DataValue, String)
+                        Case "DIC"
+                            If DIC.Length > 0 Then
+                                DPH = True
+                            Else
+                                DPH = False
+                            End If
+                        Case "ICDPH"
+                            If ICDPH.Length > 0 Then
+                                DPH = True
+                            Else
+                                DPH = False
+                            End If
+                    End Select
 
-                Core.NETCore.Partneri.Import.CreatePartner(UserID, NazevFirmy, Ulice, Mesto, PSC, CountryId, ICO, DIC, _
-                                    ICDPH, Email1, Email2, Telefon1, Telefon2, Poznamka, _
-                                    DPH, EshopLogin, EshopHeslo)
-                ' ActVal is shown before it is incremented, so 3 rows report 0, 1 and 2 of 3.
-                SetProgress(CtlDataSource1.DataRowsCount, ActVal, "Probíhá import položky " & ActVal & " z " & CtlDataSource1.DataRowsCount & "...")
-                ActVal += 1
+                    Core.NETCore.Partneri.Import.CreatePartner(UserID, NazevFirmy, Ulice, Mesto, PSC, CountryId, ICO, DIC, _
+                                        ICDPH, Email1, Email2, Telefon1, Telefon2, Poznamka, _
+                                        DPH, EshopLogin, EshopHeslo)
+                    ' ActVal is shown before it is incremented, so 3 rows report 0, 1 and 2 of 3.
+                    SetProgress(CtlDataSource1.DataRowsCount, ActVal, "Probíhá import položky " & ActVal & " z " & CtlDataSource1.DataRowsCount & "...")
+                    ActVal += 1
 
-            Loop
+                Loop
 
-            CtlDataSource1.Close()
+            Finally
+                CtlDataSource1.Close()
 
-            Core.NETCore.Import.ImportSessions.EndSession(SessionID, "")
+                Core.NETCore.Import.ImportSessions.EndSession(SessionID, "")
+            End Try
 
             ' Both flags are reset so a stop clicked after the last row cannot cancel the next
             ' run.
@@ -287,6 +290,11 @@ Public Class Import_Kontakty
         Catch ex As Exception
 
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
 
         End Try
 
