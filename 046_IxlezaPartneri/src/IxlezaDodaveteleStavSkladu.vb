@@ -133,15 +133,17 @@ Public Class IxlezaDodaveteleStavSkladu
                 Case "Add"
                     ' The new ID is taken before the dialog opens. True opens the form for a new
                     ' record, False for an existing one.
-                    Dim AddForm As New frmAddStavSkladu(Core.NETCore.Database.NewID("SYSTEM_Kontakty_Dodavatele_StavSkladu"), iIDPartner, True)
-                    If AddForm.ShowDialog = DialogResult.OK Then
-                        Nacist()
-                    End If
+                    Using AddForm As New frmAddStavSkladu(Core.NETCore.Database.NewID("SYSTEM_Kontakty_Dodavatele_StavSkladu"), iIDPartner, True)
+                        If AddForm.ShowDialog = DialogResult.OK Then
+                            Nacist()
+                        End If
+                    End Using
                 Case "Edit"
-                    Dim EditForm As New frmAddStavSkladu(grd.SelectedID, iIDPartner, False)
-                    If EditForm.ShowDialog = DialogResult.OK Then
-                        Nacist()
-                    End If
+                    Using EditForm As New frmAddStavSkladu(grd.SelectedID, iIDPartner, False)
+                        If EditForm.ShowDialog = DialogResult.OK Then
+                            Nacist()
+                        End If
+                    End Using
                 Case "Import"
                     ' The import window is modeless and no reload follows, so imported rows appear
                     ' only after Refresh.
@@ -234,10 +236,11 @@ Public Class IxlezaDodaveteleStavSkladu
     Private Sub grd_OnEdit() Handles grd.OnEdit
         ' Guards against the edit event firing with nothing selected.
         If grd.Selected.Rows.Count = 0 Then Exit Sub
-        Dim EditForm As New frmAddStavSkladu(grd.SelectedID, iIDPartner, False)
-        If EditForm.ShowDialog = DialogResult.OK Then
-            Nacist()
-        End If
+        Using EditForm As New frmAddStavSkladu(grd.SelectedID, iIDPartner, False)
+            If EditForm.ShowDialog = DialogResult.OK Then
+                Nacist()
+            End If
+        End Using
     End Sub
     Private Sub grd_OnSelectionChange() Handles grd.OnSelectionChange
         SetButtonLayout()
@@ -255,6 +258,8 @@ Public Class IxlezaDodaveteleStavSkladu
     Private Sub grd_OnAsyncLoadEnd() Handles grd.OnAsyncLoadEnd
         IxlezaCaption1.Enabled = True
         UltraToolbarsManager1.Enabled = True
+        Me.Cursor = Cursors.Default
+        MainForm.GetNew().SetCursor(Cursors.Default)
         ' After a reload the selection may differ, so Edit and DeleteSelected are re-evaluated.
         SetButtonLayout()
     End Sub
