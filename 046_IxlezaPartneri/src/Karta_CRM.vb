@@ -33,41 +33,44 @@ Public Class Karta_CRM
         Try
             Dim SQLCommand As SqlCommand = New SqlCommand("SELECT * from SYSTEM_Kontakty_CRM_Session WHERE ID=" & Me.ID, NETCore.Database.Connection)
             Dim oReader As SqlDataReader = SQLCommand.ExecuteReader()
+            Try
 
-            If oReader.Read Then
+                If oReader.Read Then
 
-                If Not iAddNewMode Then
-                    ' Outside add-new mode the partner is taken from the stored row; in add-new
-                    ' mode the partner passed to the constructor is kept. A null IDKontakt gives
-                    ' 0.
-                    iIDPartner = Val(oReader("IDKontakt") & "")
+                    If Not iAddNewMode Then
+                        ' Outside add-new mode the partner is taken from the stored row; in add-new
+                        ' mode the partner passed to the constructor is kept. A null IDKontakt gives
+                        ' 0.
+                        iIDPartner = Val(oReader("IDKontakt") & "")
+                    End If
+                    AX_Doklad1.IDKontakt = iIDPartner
+                    IFormMainBar1.Description = NETCore.Partneri.Partner.Nazev(iIDPartner)
+                    LblGPSLatitude.Text = "S:" & Trim(oReader("Latitude") & "")
+                    LblGPSLongitude.Text = "N:" & Trim(oReader("Longitude") & "")
+                    lblDatum.Text = Format(oReader("Datum"), "dd.MM.yyyy")
+                    LblOsoba.Text = NETCore.Users.User.JmenoUzivatele(Val(oReader("IDUzivatel") & ""), "")
+
+                    txtPoznamky.Text = Trim(oReader("Popis") & "")
+
+
+                    txt_duvod.Text = Trim(oReader("Duvod") & "")
+
+                    ' Only the value 1 counts as closed. Null or any other value leaves the box
+                    ' unchecked.
+                    If Val(oReader("CRM_Done") & "") = 1 Then
+                        chk_Hotovo.Checked = True
+                    Else
+                        chk_Hotovo.Checked = False
+                    End If
+                    AX_Doklad1.IDDoklad = Val(oReader("ID_Doklad") & "")
+
+                    ' Rebuilds the combo and selects the stored type.
+                    NETCore.Ciselniky.Ciselnik.FillList(888, typkontaktu, 1, Val(oReader("IDTypCRMKontakt") & ""), False, " ", )
+
                 End If
-                AX_Doklad1.IDKontakt = iIDPartner
-                IFormMainBar1.Description = NETCore.Partneri.Partner.Nazev(iIDPartner)
-                LblGPSLatitude.Text = "S:" & Trim(oReader("Latitude") & "")
-                LblGPSLongitude.Text = "N:" & Trim(oReader("Longitude") & "")
-                lblDatum.Text = Format(oReader("Datum"), "dd.MM.yyyy")
-                LblOsoba.Text = NETCore.Users.User.JmenoUzivatele(Val(oReader("IDUzivatel") & ""), "")
-
-                txtPoznamky.Text = Trim(oReader("Popis") & "")
-
-
-                txt_duvod.Text = Trim(oReader("Duvod") & "")
-
-                ' Only the value 1 counts as closed. Null or any other value leaves the box
-                ' unchecked.
-                If Val(oReader("CRM_Done") & "") = 1 Then
-                    chk_Hotovo.Checked = True
-                Else
-                    chk_Hotovo.Checked = False
-                End If
-                AX_Doklad1.IDDoklad = Val(oReader("ID_Doklad") & "")
-
-                ' Rebuilds the combo and selects the stored type.
-                NETCore.Ciselniky.Ciselnik.FillList(888, typkontaktu, 1, Val(oReader("IDTypCRMKontakt") & ""), False, " ", )
-
-            End If
-            NETCore.Database.Close(oReader, SQLCommand)
+            Finally
+                NETCore.Database.Close(oReader, SQLCommand)
+            End Try
 
             ' Runs even when no row was found, so the task list follows Me.ID.
             CtlTaskListEmbedded1.LoadFormByCRMItem(Me.ID)
