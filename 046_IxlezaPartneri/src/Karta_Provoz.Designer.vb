@@ -251,7 +251,7 @@ Partial Class Karta_Provoz
         Me.ILabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.ILabel2.Size = New System.Drawing.Size(166, 17)
         Me.ILabel2.TabIndex = 421
-        Me.ILabel2.Tag = "<LS:658#>"
+        Me.ILabel2.Tag = ""
         Me.ILabel2.Text = "Zkratka :"
         '
         'TxtZkratka
