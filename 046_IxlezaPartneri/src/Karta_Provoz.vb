@@ -48,35 +48,38 @@ Public Class Karta_Provoz : Inherits Ixleza.Controls.IForm
             sqlCmd.Parameters.AddWithValue("@ID", ID)
             Dim reader As SqlDataReader = sqlCmd.ExecuteReader
 
-            ' If no row matches the ID, the fields keep their designer defaults.
-            If reader.Read Then
-                ' The transport list is filled only when the branch row exists, with the stored
-                ' value preselected and the partner's payment type passed in.
-                Core.NETCore.Dopravy.Doprava.ListOfDopravniSluzby(CboDoprava, Val(reader.Item("Doprava_Ostatni_Val") & ""), True, False, True, Core.NETCore.Partneri.Partner.PaymentType(iIDPartner), " ", False)
-                TxtNazevFirmy.Text = Trim(reader.Item("NazevFirmy") & "")
-                TxtZkratka.Text = Trim(reader.Item("ZaraditJako") & "")
-                TxtUlice.Text = reader.Item("Ulice") & ""
-                txtMesto.Text = Trim(reader.Item("Mesto") & "")
-                TxtPsc.Text = Trim(reader.Item("PSC") & "")
-                TxtKraj.Text = Trim(reader.Item("Kraj") & "")
-                ' The country ID is kept in the Tag and the name is shown as text. The box is
-                ' read-only, so only the picker changes the ID. A NULL column gives 0, which
-                ' ValidateForm rejects.
-                TxtStat.Tag = Val(reader.Item("Stat") & "")
-                TxtStat.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(Val(reader.Item("Stat") & ""))
-                TxtPoznamky1.Text = Trim(reader.Item("Poznamka_1") & "")
-                TxtPoznamka2.Text = Trim(reader.Item("Poznamka_2") & "")
-                TxtStaniceUrceni.Text = Trim(reader.Item("dpr_StaniceUrceni") & "")
-                cboSkupinaObjednavek.Text = Trim(reader.Item("Objednavky_Skupina") & "")
-                ' The box is checked only when the stored value is exactly 1. NULL, 0 and any
-                ' other number leave it unchecked. The same rule applies to the GEIS flags below.
-                ChkIndivPrices.Checked = IIf(Val(reader.Item("Price_EnableCustom") & "") = 1, True, False)
-                chkGEIS_D12.Checked = IIf(Val(reader.Item("GEIS_D12") & "") = 1, True, False)
-                chkGEIS_SMSAvizo.Checked = IIf(Val(reader.Item("GEIS_SMSAvizo") & "") = 1, True, False)
-                chkGEIS_TelAvizo.Checked = IIf(Val(reader.Item("GEIS_TelAvizo") & "") = 1, True, False)
-            End If
+            Try
+                ' If no row matches the ID, the fields keep their designer defaults.
+                If reader.Read Then
+                    ' The transport list is filled only when the branch row exists, with the stored
+                    ' value preselected and the partner's payment type passed in.
+                    Core.NETCore.Dopravy.Doprava.ListOfDopravniSluzby(CboDoprava, Val(reader.Item("Doprava_Ostatni_Val") & ""), True, False, True, Core.NETCore.Partneri.Partner.PaymentType(iIDPartner), " ", False)
+                    TxtNazevFirmy.Text = Trim(reader.Item("NazevFirmy") & "")
+                    TxtZkratka.Text = Trim(reader.Item("ZaraditJako") & "")
+                    TxtUlice.Text = reader.Item("Ulice") & ""
+                    txtMesto.Text = Trim(reader.Item("Mesto") & "")
+                    TxtPsc.Text = Trim(reader.Item("PSC") & "")
+                    TxtKraj.Text = Trim(reader.Item("Kraj") & "")
+                    ' The country ID is kept in the Tag and the name is shown as text. The box is
+                    ' read-only, so only the picker changes the ID. A NULL column gives 0, which
+                    ' ValidateForm rejects.
+                    TxtStat.Tag = Val(reader.Item("Stat") & "")
+                    TxtStat.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(Val(reader.Item("Stat") & ""))
+                    TxtPoznamky1.Text = Trim(reader.Item("Poznamka_1") & "")
+                    TxtPoznamka2.Text = Trim(reader.Item("Poznamka_2") & "")
+                    TxtStaniceUrceni.Text = Trim(reader.Item("dpr_StaniceUrceni") & "")
+                    cboSkupinaObjednavek.Text = Trim(reader.Item("Objednavky_Skupina") & "")
+                    ' The box is checked only when the stored value is exactly 1. NULL, 0 and any
+                    ' other number leave it unchecked. The same rule applies to the GEIS flags below.
+                    ChkIndivPrices.Checked = IIf(Val(reader.Item("Price_EnableCustom") & "") = 1, True, False)
+                    chkGEIS_D12.Checked = IIf(Val(reader.Item("GEIS_D12") & "") = 1, True, False)
+                    chkGEIS_SMSAvizo.Checked = IIf(Val(reader.Item("GEIS_SMSAvizo") & "") = 1, True, False)
+                    chkGEIS_TelAvizo.Checked = IIf(Val(reader.Item("GEIS_TelAvizo") & "") = 1, True, False)
+                End If
 
-            Core.NETCore.Database.Close(reader, sqlCmd)
+            Finally
+                Core.NETCore.Database.Close(reader, sqlCmd)
+            End Try
             ' This runs after the custom-pricing box has been loaded, so the prices button
             ' reflects the stored flag.
             SetTlacitka()
@@ -121,10 +124,11 @@ Public Class Karta_Provoz : Inherits Ixleza.Controls.IForm
         sqlCmd.Parameters.AddWithValue("@GEIS_D12", IIf(chkGEIS_D12.Checked = True, 1, 0))
         sqlCmd.Parameters.AddWithValue("@GEIS_SMSAvizo", IIf(chkGEIS_SMSAvizo.Checked = True, 1, 0))
         sqlCmd.Parameters.AddWithValue("@GEIS_TelAvizo", IIf(chkGEIS_TelAvizo.Checked = True, 1, 0))
+        Dim dopravaVal As Object = If(CboDoprava.SelectedItem Is Nothing, 0, CboDoprava.SelectedItem.DataValue)
         ' The flag is 1 only when the chosen transport value is above zero. For example, 7 stores
         ' 1 and 0 stores 0. The value itself goes to Doprava_Ostatni_Val on the next line.
-        sqlCmd.Parameters.AddWithValue("@Doprava_Ostatni", IIf(CboDoprava.SelectedItem.DataValue > 0, 1, 0))
-        sqlCmd.Parameters.AddWithValue("@Doprava_Ostatni_Val", CboDoprava.SelectedItem.DataValue)
+        sqlCmd.Parameters.AddWithValue("@Doprava_Ostatni", IIf(dopravaVal > 0, 1, 0))
+        sqlCmd.Parameters.AddWithValue("@Doprava_Ostatni_Val", dopravaVal)
         sqlCmd.Parameters.AddWithValue("@Objednavky_Skupina", Strings.Left(cboSkupinaObjednavek.Text, 10))
         sqlCmd.Parameters.AddWithValue("@Poznamka_1", Strings.Left(TxtPoznamky1.Text, 500))
         sqlCmd.Parameters.AddWithValue("@Poznamka_2", Strings.Left(TxtPoznamka2.Text, 500))
