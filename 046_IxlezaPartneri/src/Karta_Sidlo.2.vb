@@ -126,13 +126,15 @@ Partial Public Class Karta_Sidlo
     ''' with the same first name and surname already exists.
     ''' </summary>
     Public Sub Vytvorit_OsobuVeFirme()
+        Dim cn_SQL_Rs As SqlClient.SqlDataReader = Nothing
+        Dim cn_SQL_cmd As SqlClient.SqlCommand = Nothing
         Try
-            Dim cn_SQL_Rs As SqlClient.SqlDataReader
-            Dim cn_SQL_cmd As New SqlClient.SqlCommand("SELECT KrestniJmeno,Prijmeni from SYSTEM_Kontakty where ID=" & ID, Core.NETCore.Database.Connection)
+            cn_SQL_cmd = New SqlClient.SqlCommand("SELECT KrestniJmeno,Prijmeni,TitulPredJmenem,TitulZaJmenem from SYSTEM_Kontakty where ID=" & ID, Core.NETCore.Database.Connection)
             Dim cn_SQL_cmd2 As SqlClient.SqlCommand
             cn_SQL_Rs = cn_SQL_cmd.ExecuteReader
+            cn_SQL_Rs.Read()
 
-            If Me.Test_OsobaExist(Trim(cn_SQL_Rs.Item("KrestniJmeno").Value & ""), Trim(cn_SQL_Rs.Item("Prijmeni").Value & "")) = True Then
+            If Me.Test_OsobaExist(Trim(cn_SQL_Rs.Item("KrestniJmeno") & ""), Trim(cn_SQL_Rs.Item("Prijmeni") & "")) = True Then
                 Core.NETCore.Database.Close(cn_SQL_Rs, cn_SQL_cmd)
                 Exit Sub
             End If
@@ -156,6 +158,7 @@ Partial Public Class Karta_Sidlo
             Me.Synaptic_Kontakty_Osoby1.Nacist(ID)
 
         Catch ex As Exception
+            Core.NETCore.Database.Close(cn_SQL_Rs, cn_SQL_cmd)
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
