@@ -227,60 +227,61 @@ Partial Public Class Karta_Sidlo
         ' leaves the form as it was.
         If e.Button.Key = "Get" Then
             Try
-                Dim frm As New OvereniKontaktu(TxtIco.Text, 0, OvereniKontaktu.TYP_OVERENI.ARES)
-                Dim bOverit As DialogResult
-                bOverit = frm.ShowDialog()
-                If bOverit = Windows.Forms.DialogResult.OK AndAlso Not IsNothing(frm.OutputARES) Then
-                    If frm.OutputARES.Valid Then
-                        txtNazev.Text = frm.OutputARES.Nazev
-                        TxtUlice.Text = frm.OutputARES.AdresaUlice
-                        TxtMesto.Text = frm.OutputARES.AdresaMesto
-                        txtOkres.Text = frm.OutputARES.AdresaOkres
-                        TxtPsc.Text = frm.OutputARES.AdresaPSC
-                        ' The region is not taken from the registry result but looked up in a code
-                        ' list by the postal code.
-                        TxtKraj.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(Core.NETCore.Ciselniky.Ciselnik.FindItem(3, frm.OutputARES.AdresaPSC, Core.Enums.MetodaHledani.Začátek, 1), 5)
-                        ' Tag holds the country ID and Text its display name.
-                        ' TxtStat_EditorButtonClick reads Tag back as the current selection.
-                        TxtStat.Tag = frm.OutputARES.AdresaStat
-                        TxtStat.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(frm.OutputARES.AdresaStat, 1)
-                        ' An empty DIC means the partner is not a VAT payer. The option is
-                        ' switched and the old DIC cleared, so no stale value survives a lookup.
-                        If frm.OutputARES.DIC <> "" Then
-                            OptPlatceDPH_Je.Checked = True
-                            OptPlatceDPH_Neni.Checked = False
-                            TxtDIC_1.Text = frm.OutputARES.DIC
-                        Else
-                            OptPlatceDPH_Je.Checked = False
-                            OptPlatceDPH_Neni.Checked = True
-                            TxtDIC_1.Text = ""
-                        End If
-                        ' An empty file number also clears the field.
-                        If frm.OutputARES.Spis <> "" Then
-                            txtSpisovaZnacka.Text = frm.OutputARES.Spis
-                        Else
-                            txtSpisovaZnacka.Text = ""
-                        End If
+                Using frm As New OvereniKontaktu(TxtIco.Text, 0, OvereniKontaktu.TYP_OVERENI.ARES)
+                    Dim bOverit As DialogResult
+                    bOverit = frm.ShowDialog()
+                    If bOverit = Windows.Forms.DialogResult.OK AndAlso Not IsNothing(frm.OutputARES) Then
+                        If frm.OutputARES.Valid Then
+                            txtNazev.Text = frm.OutputARES.Nazev
+                            TxtUlice.Text = frm.OutputARES.AdresaUlice
+                            TxtMesto.Text = frm.OutputARES.AdresaMesto
+                            txtOkres.Text = frm.OutputARES.AdresaOkres
+                            TxtPsc.Text = frm.OutputARES.AdresaPSC
+                            ' The region is not taken from the registry result but looked up in a code
+                            ' list by the postal code.
+                            TxtKraj.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(Core.NETCore.Ciselniky.Ciselnik.FindItem(3, frm.OutputARES.AdresaPSC, Core.Enums.MetodaHledani.Začátek, 1), 5)
+                            ' Tag holds the country ID and Text its display name.
+                            ' TxtStat_EditorButtonClick reads Tag back as the current selection.
+                            TxtStat.Tag = frm.OutputARES.AdresaStat
+                            TxtStat.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(frm.OutputARES.AdresaStat, 1)
+                            ' An empty DIC means the partner is not a VAT payer. The option is
+                            ' switched and the old DIC cleared, so no stale value survives a lookup.
+                            If frm.OutputARES.DIC <> "" Then
+                                OptPlatceDPH_Je.Checked = True
+                                OptPlatceDPH_Neni.Checked = False
+                                TxtDIC_1.Text = frm.OutputARES.DIC
+                            Else
+                                OptPlatceDPH_Je.Checked = False
+                                OptPlatceDPH_Neni.Checked = True
+                                TxtDIC_1.Text = ""
+                            End If
+                            ' An empty file number also clears the field.
+                            If frm.OutputARES.Spis <> "" Then
+                                txtSpisovaZnacka.Text = frm.OutputARES.Spis
+                            Else
+                                txtSpisovaZnacka.Text = ""
+                            End If
 
 
-                        ' Bank accounts are added only when the dialog's AktualizaceBanka flag is
-                        ' set, the payer status check is true and a list is returned. They go to
-                        ' the record with this form's ID.
-                        If frm.AktualizaceBanka Then
-                            'mame informaci zda se ma zapsat banka?
-                            If frm.OutputARES.overeniPlatceStatus Then
-                                'je platce
-                                If Not IsNothing(frm.OutputARES.BankUcty) Then
-                                    AktualizaceBanka(ID, frm.OutputARES.BankUcty)
+                            ' Bank accounts are added only when the dialog's AktualizaceBanka flag is
+                            ' set, the payer status check is true and a list is returned. They go to
+                            ' the record with this form's ID.
+                            If frm.AktualizaceBanka Then
+                                'mame informaci zda se ma zapsat banka?
+                                If frm.OutputARES.overeniPlatceStatus Then
+                                    'je platce
+                                    If Not IsNothing(frm.OutputARES.BankUcty) Then
+                                        AktualizaceBanka(ID, frm.OutputARES.BankUcty)
+                                    End If
                                 End If
+
                             End If
 
                         End If
-
                     End If
-                End If
 
 
+                End Using
             Catch ex As Exception
                 Core.NETCore.UserInterface.MainForm.GetNew().RaiseProgress()
                 Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
@@ -458,8 +459,9 @@ LabelExit:
 
     Private Sub btnCenAkceDodavatel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(230) Then Exit Sub
-        Dim frmCenAc As New FrmCenoveAkce_Dodavatel(ID)
-        frmCenAc.ShowDialog()
+        Using frmCenAc As New FrmCenoveAkce_Dodavatel(ID)
+            frmCenAc.ShowDialog()
+        End Using
 
     End Sub
 
