@@ -96,6 +96,8 @@ Partial Public Class Karta_Sidlo
                 Frm.ShowDialog()
 
             Case "SetOdberatel"
+                If Not AccessRightManager.OveritOpravneni(7800) Then Exit Sub
+
                 If NETCore.Partneri.Partner.Approving(Me.ID) > CurrentConnection.mdCurrent.User.IDApproving Then
                     MsgboxTranslated(Translator.LocalizedString(740), MsgBoxStyle.Information)
                     Exit Sub
