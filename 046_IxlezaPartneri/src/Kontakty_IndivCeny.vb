@@ -157,6 +157,7 @@ Public Class Kontakty_IndivCeny
         Try
             Edit()
         Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
@@ -191,12 +192,19 @@ Public Class Kontakty_IndivCeny
         If MsgBox("" & Translator.LocalizedString(543) & "", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ' Deletes one row per command, by the ID of each selected row. The grid reloads once
             ' after the last delete, not after each.
-            For i As Integer = 0 To Grd.Selected.Rows.Count - 1
-                Dim cmd As SqlClient.SqlCommand = New SqlClient.SqlCommand("DELETE SYSTEM_Kontakty_Indivceny WHERE ID=@ID", NETCore.Database.Connection)
-                cmd.Parameters.AddWithValue("@ID", Grd.Selected.Rows(i).Cells("ID").Value)
-                cmd.ExecuteNonQuery()
-                NETCore.Database.Close(cmd)
-            Next
+            Try
+                For i As Integer = 0 To Grd.Selected.Rows.Count - 1
+                    Dim cmd As SqlClient.SqlCommand = New SqlClient.SqlCommand("DELETE SYSTEM_Kontakty_Indivceny WHERE ID=@ID", NETCore.Database.Connection)
+                    Try
+                        cmd.Parameters.AddWithValue("@ID", Grd.Selected.Rows(i).Cells("ID").Value)
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        NETCore.Database.Close(cmd)
+                    End Try
+                Next
+            Catch ex As Exception
+                NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            End Try
             Nacist()
         End If
     End Sub
