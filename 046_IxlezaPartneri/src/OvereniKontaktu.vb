@@ -141,7 +141,7 @@ Public Class OvereniKontaktu
                         Exit Sub
                     End If
 
-                    Me.Size = New Size(550, 443)
+                    Me.Size = New Size(550, 580)
                     btnClose.Enabled = False
                     btnPrenos.Visible = False
                     chkBankUcty.Visible = False
@@ -537,6 +537,7 @@ Public Class OvereniKontaktu
                 End Select
             End If
         Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
