@@ -48,6 +48,7 @@ Public Class PCLInterface_CRM
             ' callers must tell apart from -1.
             If frmKarta.ShowDialog() = DialogResult.OK Then
                 Add_CRM = IDReturn
+                frmKarta.Dispose()
             Else
                 frmKarta.Dispose()
                 frmKarta = Nothing
@@ -64,12 +65,13 @@ Public Class PCLInterface_CRM
     ''' </summary>
     Public Function OpenCRM(ID As Integer) As Boolean
         Try
-            Dim frmkarta As New Karta_CRM(ID)
-            If frmkarta.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Return True
-            Else
-                Return False
-            End If
+            Using frmkarta As New Karta_CRM(ID)
+                If frmkarta.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Return True
+                Else
+                    Return False
+                End If
+            End Using
         Catch ex As Exception
             Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
