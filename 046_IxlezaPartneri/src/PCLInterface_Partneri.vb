@@ -33,7 +33,7 @@ Public Class PCLInterface_Partneri
         ' modeless, the ID is returned as soon as it is shown, not when the user saves.
         Try
             'overi oravneni na pridani partnera
-            If Not NETCore.Users.AccessRightManager.OveritOpravneni(70) Then Exit Function
+            If Not NETCore.Users.AccessRightManager.OveritOpravneni(70) Then Return -1
 
             ' The fields are written with an UPDATE keyed on this ID, so a row with this ID must
             ' already exist once NewID returns.
@@ -64,9 +64,12 @@ Public Class PCLInterface_Partneri
             command.Parameters.AddWithValue("@IDSklad", CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad)
             command.Parameters.AddWithValue("@IDMena", NETCore.WorldRegions.Currency.Currency.ID)
             command.Parameters.AddWithValue("@ID", newid)
-            command.ExecuteNonQuery()
-            ' The command is closed before the card opens, so it is not held while the user edits.
-            Database.Close(command)
+            Try
+                command.ExecuteNonQuery()
+            Finally
+                ' The command is closed before the card opens, so it is not held while the user edits.
+                Database.Close(command)
+            End Try
 
             'Open Card
             Dim karta As New Karta_Sidlo(newid, OpenModeList.EditNew)
