@@ -20,14 +20,15 @@ Partial Public Class PCLInterface_Partneri
     ''' <returns>ID vybrane provozovny nebo -1</returns>
     Public Overrides Function AK_Upresnit_Provozovnu(ByVal IDSidlo As Integer) As Integer
         ' Lets the user pick one branch of the given head office.
-        Dim oform As New Get_Provozovna
-        oform.Nacist(IDSidlo)
-        If oform.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' Val reads the leading number of the Tag text, so "12abc" gives 12 and a non-numeric
-            ' tag gives 0 instead of throwing.
-            Return CInt(Val(oform.Tag))
-        End If
-        Return -1
+        Using oform As New Get_Provozovna
+            oform.Nacist(IDSidlo)
+            If oform.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ' Val reads the leading number of the Tag text, so "12abc" gives 12 and a
+                ' non-numeric tag gives 0 instead of throwing.
+                Return CInt(Val(oform.Tag))
+            End If
+            Return -1
+        End Using
     End Function
 
 #End Region 'Provozovny
@@ -41,12 +42,13 @@ Partial Public Class PCLInterface_Partneri
     ''' <returns>true pri zmene osoby ,jinak false</returns>
     Public Overrides Function OpenPerson(ByVal ID As Integer) As Boolean
         ' The partner is looked up from the person, so the caller passes only the person ID.
-        Dim karta As New frmKartaOsoby(ID, Osoby.IDPartnera(ID), False)
-        If karta.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Return True
-        Else
-            Return False
-        End If
+        Using karta As New frmKartaOsoby(ID, Osoby.IDPartnera(ID), False)
+            If karta.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Return True
+            Else
+                Return False
+            End If
+        End Using
     End Function
 
 #End Region 'Osoby
@@ -127,8 +129,9 @@ Partial Public Class PCLInterface_Partneri
             End If
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Return -1
         Finally
-            Item.Dispose()
+            If Item IsNot Nothing Then Item.Dispose()
         End Try
 
     End Function
