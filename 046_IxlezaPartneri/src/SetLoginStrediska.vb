@@ -31,6 +31,7 @@ Public Class SetLoginStrediska
 
         System.Windows.Forms.Application.DoEvents()
 
+        Dim xCommand As SqlCommand = Nothing
         Try
             ' The column aliases must match the names used in grd_InitializeLayout. The LEFT JOIN
             ' keeps logins whose unit row is missing. LTRIM/RTRIM drops the joining space, so
@@ -47,21 +48,23 @@ Public Class SetLoginStrediska
                         "           PROVOZOVNY_CIS_Strediska with (nolock) ON SYSTEM_Kontakty_EDISettings.IDStredisko = PROVOZOVNY_CIS_Strediska.ID" & _
                         " WHERE " & _
                         "     SYSTEM_Kontakty_EDISettings.IDPartner=" & CStr(Val(iIDPartner)) & "  "
-            Dim xCommand As New SqlCommand(sSQL, Database.Connection)
+            xCommand = New SqlCommand(sSQL, Database.Connection)
             Dim dt As New DataTable
             dt.Load(xCommand.ExecuteReader())
 
             grd.DataSource = dt
-            Database.Close(xCommand)
 
             ' The new data source drops the old selection, so the buttons are recomputed.
             SetTlacitka()
 
         Catch ex As Exception
-
+            SetTlacitka()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         Finally
-
+            If xCommand IsNot Nothing Then
+                Database.Close(xCommand)
+            End If
         End Try
 
         ' This is reached even when the load fails, because the Catch absorbs the exception. The
@@ -173,8 +176,11 @@ Public Class SetLoginStrediska
                     ' throwing.
                     Dim sSQL As String = "DELETE FROM SYSTEM_Kontakty_EDISettings WHERE ID=" & CStr(Val(grd.Selected.Rows(idx).Cells("ID").Value & ""))
                     Dim SQLTutuSpecifikaci As New SqlCommand(sSQL, Database.Connection)
-                    SQLTutuSpecifikaci.ExecuteNonQuery()
-                    Database.Close(SQLTutuSpecifikaci)
+                    Try
+                        SQLTutuSpecifikaci.ExecuteNonQuery()
+                    Finally
+                        Database.Close(SQLTutuSpecifikaci)
+                    End Try
                 Next
 
 
@@ -184,7 +190,8 @@ Public Class SetLoginStrediska
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Nacist()
         End Try
     End Sub
 
