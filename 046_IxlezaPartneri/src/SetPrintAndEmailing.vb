@@ -67,6 +67,7 @@ Public Class SetPrintAndEmailing
 
         Try
 
+            iFormLoaded = False
             Dim emailSettings As Core.NETCore.Partneri.Email.EmailingSettings = Core.NETCore.Partneri.Email.GetPartnerEmailingSettings(iIDKontakt)
 
             ' vydane doklady....
@@ -328,10 +329,11 @@ Public Class SetPrintAndEmailing
         End If
 
         If chkSendVD_SendPolozky.Checked Then
-            ' The CSV variants with header rows match neither Case, so the TXT and XLS icons keep
-            ' whatever visibility they had before.
+            ' The CSV variants with header rows show the TXT icon like the other CSV types.
             Select Case CInt(cboItemsVD_ExportType.SelectedItem.DataValue)
                 Case Core.NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_semicolon, _
+                        Core.NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_semicolon_with_header_rows, _
+                        Core.NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_semicolon_with_header_rows_withexternalnum, _
                         Core.NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_tab
                     Me.VD_pb_TXT.Visible = True
                     Me.VD_pb_XLS.Visible = False
@@ -368,6 +370,8 @@ Public Class SetPrintAndEmailing
         If chkSendDL_SendPolozky.Checked Then
             Select Case CInt(cboItemsDL_ExportType.SelectedItem.DataValue)
                 Case Core.NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_semicolon, _
+                        Core.NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_semicolon_with_header_rows, _
+                        Core.NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_semicolon_with_header_rows_withexternalnum, _
                         Core.NETCore.Exporting.DataExporter.ExportType.CSV_delimiter_tab
                     Me.DL_pb_TXT.Visible = True
                     Me.DL_pb_XLS.Visible = False
