@@ -71,7 +71,7 @@ Partial Public Class SetingEshop
             Core.NETCore.Eshop.Configuration.Customer.LoadList_EshopZpetneListyRights(cboZpetneListy, Core.NETCore.Eshop.Configuration.Customer.Eshop_ZpetneListyRights(iIDProvozovna))
 
             '--- Individuální uzavírání účtu - evidence počtu hledání (na middleware) ---
-            chkIndividualniUzamykaniUctu.Checked = Core.NETCore.Eshop.Configuration.Customer.Eshop_IndividualZamykaniUctu(iIDKontakt)
+            chkIndividualniUzamykaniUctu.Checked = Core.NETCore.Eshop.Configuration.Customer.Eshop_IndividualZamykaniUctu(iIDProvozovna)
 
             '--- Zobrazit čísla skupin ---
             chkViewGroupNumbers.Checked = Core.NETCore.Eshop.Configuration.Customer.Eshop_ZobrazitCislaSkupin(iIDProvozovna)
@@ -204,6 +204,8 @@ Partial Public Class SetingEshop
             Core.NETCore.Eshop.Configuration.CustomerAdvancedServices.TecRMI(iIDProvozovna) = cboAdvanced_TecRMI.SelectedItem.DataValue
 
         Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Me.DialogResult = DialogResult.None
         End Try
     End Sub
 
@@ -230,6 +232,7 @@ Partial Public Class SetingEshop
         If Me.DialogResult = DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If Me.DialogResult = DialogResult.None Then e.Cancel = True
             Else
                 e.Cancel = True
                 Me.DialogResult = DialogResult.None
