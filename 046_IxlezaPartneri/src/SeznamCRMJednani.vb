@@ -291,9 +291,10 @@ Public Class SeznamCRMJednani
                     .MinWidth = 100
                 End With
 
-                ' OutlookGroupBy together with the sorted column below groups rows by week number,
-                ' newest week first.
+                ' OutlookGroupBy together with the sorted columns below groups rows by year and then
+                ' by week number, newest first.
                 .Layout.ViewStyleBand = ViewStyleBand.OutlookGroupBy
+                .SortedColumns.Add("Rok", True, True)
                 ' The arguments are descending = True and groupBy = True.
                 .SortedColumns.Add("Tyden", True, True)
             End With
@@ -382,6 +383,7 @@ Public Class SeznamCRMJednani
                 UltraToolbarsManager1.Tools("OpenPartner").SharedProps.Enabled = False
                 UltraToolbarsManager1.Tools("OpenPripad").SharedProps.Enabled = False
                 UltraToolbarsManager1.Tools("OpenDoklad").SharedProps.Enabled = False
+                UltraToolbarsManager1.Tools("ShowOnMap").SharedProps.Enabled = False
 
             End If
         Catch ex As Exception
