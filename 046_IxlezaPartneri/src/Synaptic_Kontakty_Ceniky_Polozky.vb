@@ -52,11 +52,11 @@ Public Class Synaptic_Kontakty_Ceniky_Polozky
     End Property
 
     ''' <summary>
-    ''' Reloads only when the ID differs from the current one. Calling it again with the same
-    ''' supplier does not refresh the grid.
+    ''' Reloads when the ID differs from the current one or the current supplier is not yet
+    ''' initialized. Calling it again with the same, already loaded supplier does not refresh the grid.
     ''' </summary>
     Public Sub Nacist(ByVal IDDodavatel As Integer)
-        If Me.iIDDodavatel <> IDDodavatel Then
+        If Me.iIDDodavatel <> IDDodavatel OrElse Not Initialized Then
             Initialized = False
             Me.iIDDodavatel = IDDodavatel
             Nacist()
