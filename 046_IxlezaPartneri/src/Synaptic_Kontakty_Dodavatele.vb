@@ -43,7 +43,7 @@ Partial Public Class Synaptic_Kontakty_Dodavatele
                 "UNION" & _
                 "				SELECT	" & _
                 "		ID, " & _
-                " 						v_KONTAKTY_dodavatele.Zkratka + ' - ' + v_KONTAKTY_dodavatele.Zkratka as " & _
+                " 						v_KONTAKTY_dodavatele.Zkratka + ' - ' + v_KONTAKTY_dodavatele.Nazev as " & _
                 " Nazev_Firmy " & _
                 "FROM	" & _
                 "			v_KONTAKTY_dodavatele " & _
