@@ -25,6 +25,7 @@ Partial Class Synaptic_Kontakty_Fakturace
     Private Sub InitializeComponent()
         Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim pnlDoklad As System.Windows.Forms.Panel = New System.Windows.Forms.Panel()
         Me.Label9 = New Ixleza.Controls.ILabel()
         Me.nm_Dny = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
         Me.Label6 = New Ixleza.Controls.ILabel()
@@ -99,7 +100,7 @@ Partial Class Synaptic_Kontakty_Fakturace
         '
         Me.optFaktura.AutoTranslate = True
         Me.optFaktura.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.optFaktura.Location = New System.Drawing.Point(21, 29)
+        Me.optFaktura.Location = New System.Drawing.Point(0, 0)
         Me.optFaktura.Name = "optFaktura"
         Me.optFaktura.Size = New System.Drawing.Size(254, 18)
         Me.optFaktura.TabIndex = 10
@@ -110,7 +111,7 @@ Partial Class Synaptic_Kontakty_Fakturace
         '
         Me.optParagon.AutoTranslate = True
         Me.optParagon.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.optParagon.Location = New System.Drawing.Point(21, 50)
+        Me.optParagon.Location = New System.Drawing.Point(0, 21)
         Me.optParagon.Name = "optParagon"
         Me.optParagon.Size = New System.Drawing.Size(254, 18)
         Me.optParagon.TabIndex = 11
@@ -119,8 +120,13 @@ Partial Class Synaptic_Kontakty_Fakturace
         '
         'Synaptic_Kontakty_Fakturace
         '
-        Me.Controls.Add(Me.optParagon)
-        Me.Controls.Add(Me.optFaktura)
+        pnlDoklad.Location = New System.Drawing.Point(21, 29)
+        pnlDoklad.Name = "pnlDoklad"
+        pnlDoklad.Size = New System.Drawing.Size(254, 39)
+        pnlDoklad.TabIndex = 10
+        pnlDoklad.Controls.Add(Me.optParagon)
+        pnlDoklad.Controls.Add(Me.optFaktura)
+        Me.Controls.Add(pnlDoklad)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.nm_Dny)
         Me.Controls.Add(Me.Label6)
