@@ -199,7 +199,7 @@ Public Class Synaptic_Kontakty_Osoby
             End Select
 
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod())
         End Try
     End Sub
 
