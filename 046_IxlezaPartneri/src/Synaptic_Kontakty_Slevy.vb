@@ -73,7 +73,7 @@ Public Class Synaptic_Kontakty_Slevy
                   "            CASE WHEN isnull((SELECT SYSTEM_Kontakty_Slevy.ID FROM SYSTEM_Kontakty_Slevy WHERE ID_Hladina=" & iIDHladina & " AND " & _
                   "                       ID_Dodavatel=" & iIDDodavatel & " AND " & _
                   "                       ID_Zakaznik=" & iIDZakaznik & " AND " & _
-                  "                       ID_Skupina_Typ=" & -1 & " AND ID_Skupina=-1 ),0) > 0 THEN 1 ELSE 0 END as HasIndiv, " & _
+                  "                       ID_Skupina_Typ=" & Core.NETCore.Produkty.Enums.UrovenSkladu.Zadna & " AND ID_Skupina=-1 ),0) > 0 THEN 1 ELSE 0 END as HasIndiv, " & _
                   "       @Nazev as Nazev, " & _
                   "       isnull((SELECT Rabat_Procenta from SYSTEM_Kontakty_Ceny " & _
                   "           WHERE       ID_Hladina=" & iIDHladina & " AND " & _
@@ -256,6 +256,9 @@ Public Class Synaptic_Kontakty_Slevy
 			Set_Tlacitka()
 
 		Catch ex As Exception
+			SelectedID = -1
+			SelectedBandID = -1
+			Grd.ResumeLayout()
 			Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
 		End Try
 		Application.DoEvents()
