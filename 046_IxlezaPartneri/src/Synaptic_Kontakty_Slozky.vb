@@ -302,6 +302,14 @@ Public Class Synaptic_Kontakty_Slozky
         _command.Parameters.AddWithValue("@Nazev", If(e.TreeNode.Text, ""))
         _command.ExecuteNonQuery()
         Database.Close(_command)
+        ' Contacts store folder names as '#Name;', so the old entry is replaced with the new name.
+        If OriginNazev <> "" Then
+            _command = New SqlCommand("UPDATE SYSTEM_KONTAKTY SET Folders_Names=replace(Folders_Names,'#' + @Old + ';','#' + @Nazev + ';') WHERE Folders_Names like '%#' + @Old + ';%' ", Database.Connection)
+            _command.Parameters.AddWithValue("@Old", OriginNazev)
+            _command.Parameters.AddWithValue("@Nazev", If(e.TreeNode.Text, ""))
+            _command.ExecuteNonQuery()
+            Database.Close(_command)
+        End If
     End Sub
     Private Sub SetTlacitka()
         ' With no selection, Nova keeps its previous state. AddFolder ignores the click in that
@@ -318,7 +326,7 @@ Public Class Synaptic_Kontakty_Slozky
         Else
             UltraToolbarsManager1.Tools("Nova").SharedProps.Enabled = True
             UltraToolbarsManager1.Tools("Prejmenovat").SharedProps.Enabled = True
-            UltraToolbarsManager1.Tools("Odstranit").SharedProps.Enabled = True
+            UltraToolbarsManager1.Tools("Odstranit").SharedProps.Enabled = UltraTree1.SelectedNodes(0).Key() > -1
             UltraToolbarsManager1.Tools("Vlastnosti").SharedProps.Enabled = True
         End If
     End Sub
