@@ -341,6 +341,7 @@ Public Class UI_Seznam
                 Case "mn_Refresh" : Nacist()
             End Select
         Catch ex As Exception
+            Call Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
 
         End Try
 
@@ -360,6 +361,7 @@ Public Class UI_Seznam
         Try
             Core.NETCore.Partneri.Partner.GetNew.Open(Val(Me.Grd.Selected.Rows(0).Cells("ID").Value))
         Catch ex As Exception
+            Call Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
 
         End Try
     End Sub
@@ -387,6 +389,9 @@ Public Class UI_Seznam
                 End If
             Else
                 Ixleza.Controls.UI.MsgboxTranslated("Není vybrán zákazník.", MsgBoxStyle.Information, Nothing, "")
+                Me.DialogResult = System.Windows.Forms.DialogResult.None
+                e.Cancel = True
+                Me.Tag = -1
             End If
         Else
             Me.Tag = -1
