@@ -28,9 +28,9 @@ Public Class ctlCRMPreview
     End Sub
 
     Private Sub InitInternal()
+        Dim Reader As SqlClient.SqlDataReader = Nothing
         Try
             Dim Cmd As New SqlClient.SqlCommand("SELECT * from SYSTEM_Kontakty_CRM_Session WHERE ID=" & iID, Core.NETCore.Database.Connection)
-            Dim Reader As SqlClient.SqlDataReader
             Reader = Cmd.ExecuteReader
             If Reader.Read Then
                 iIDPartner = Val(Reader("IDKontakt") & "")
@@ -63,6 +63,7 @@ Public Class ctlCRMPreview
             End If
 
         Catch ex As Exception
+            If Reader IsNot Nothing AndAlso Not Reader.IsClosed Then Reader.Close()
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
