@@ -44,11 +44,11 @@ Public Class ctlCenikOE
 
 #Region "-- Public subs --"
     ''' <summary>
-    ''' Assigns the field, not the property, so a changed id does not clear Initialized here. Once
-    ''' initialized, the call only stores the id and returns without loading.
+    ''' Assigns through the property, so a changed id clears Initialized and loads again. Once
+    ''' initialized with the same id, the call returns without loading.
     ''' </summary>
     Sub Nacist(IDDodavatel As Integer)
-        iIDDodavatel = IDDodavatel
+        Me.IDDodavatel = IDDodavatel
         If Initialized Then Exit Sub
 
         Nacist()
@@ -183,6 +183,7 @@ Public Class ctlCenikOE
                 Case "RefreshProducts"
                     Dim RefreshFrm As New AktualizaceCenProduktu(iIDDodavatel)
                     RefreshFrm.ShowDialog()
+                    RefreshFrm.Dispose()
                 Case "Aktualizovat" : Nacist()
             End Select
         Catch ex As Exception
