@@ -14,8 +14,8 @@ Public Class ctlConcurencyPriceList
         Me.InitializeComponent()
         ' The second argument of each search column is a column alias of the query in Nacist, so
         ' renaming Kod_Polozky or KodSkupiny there breaks the search.
-        Me.IxlezaCaption1.AddSearchColumn("Číslo skupiny (kat. číslo)", "Kod_Polozky")
-        Me.IxlezaCaption1.AddSearchColumn("Číslo konkurence", "KodSkupiny")
+        Me.IxlezaCaption1.AddSearchColumn("Číslo skupiny (kat. číslo)", "KodSkupiny")
+        Me.IxlezaCaption1.AddSearchColumn("Číslo konkurence", "Kod_Polozky")
     End Sub
 
 
@@ -189,7 +189,7 @@ Public Class ctlConcurencyPriceList
         e.Layout.Bands(0).Columns("Cena_Cizi").Format = "# ### ##0.00"
         e.Layout.Bands(0).Columns("Kurz").Header.Caption = "Kurz"
         e.Layout.Bands(0).Columns("Cena").Format = "# ### ##0.00"
-        e.Layout.Bands(0).Columns("Datum").Format = "dd:MM:yyyy HH:mm"
+        e.Layout.Bands(0).Columns("Datum").Format = "dd.MM.yyyy HH:mm"
         e.Layout.Bands(0).Columns("Cena_Cizi").CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
         e.Layout.Bands(0).Columns("Kurz").CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
         e.Layout.Bands(0).Columns("Cena").CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
