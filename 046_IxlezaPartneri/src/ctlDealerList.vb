@@ -74,13 +74,16 @@ Public Class ctlDealerList
             Qry += "  ORDER BY SYSTEM_Kontakty.NazevFirmy "
 
             Dim cmd As New SqlCommand(Qry, Core.NETCore.Database.Connection)
-            Dim table As New DataTable
-            table.Load(cmd.ExecuteReader)
+            Try
+                Dim table As New DataTable
+                table.Load(cmd.ExecuteReader)
 
 
-            Grd.DataSource = table
+                Grd.DataSource = table
 
-            Core.NETCore.Database.Close(cmd)
+            Finally
+                Core.NETCore.Database.Close(cmd)
+            End Try
 
         Catch ex As Exception
 
@@ -173,7 +176,7 @@ Public Class ctlDealerList
     End Sub
 
     Private Sub Grd_OnEdit() Handles Grd.OnEdit
-        Partner.GetNew.Open(Grd.Selected.Rows(0).Cells("ID").Value)
+        If Partner.GetNew.Open(Grd.Selected.Rows(0).Cells("ID").Value) Then Nacist()
     End Sub
 
     Private Sub AxFindBar1_Find(ByVal e As Core.AXFindBar.FindEventRaiseBy)
