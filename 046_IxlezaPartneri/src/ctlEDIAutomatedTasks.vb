@@ -197,21 +197,23 @@ Public Class ctlEDIAutomatedTasks
 
         ' A new GLOBAL_Tasks ID is taken before the dialog opens. The list reloads only when the
         ' dialog returns OK.
-        Dim item As New frmEDITask(Core.NETCore.Database.NewID("GLOBAL_Tasks"), iIDPartner, Ixleza.Controls.Enums.OpenModeList.Add)
-        If item.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Nacist()
-            Core.NETCore.Events.UI.UIPublic.AddEvent(Core.NETCore.Events.Enums.Events.TaskAdd)
-        End If
+        Using item As New frmEDITask(Core.NETCore.Database.NewID("GLOBAL_Tasks"), iIDPartner, Ixleza.Controls.Enums.OpenModeList.Add)
+            If item.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Nacist()
+                Core.NETCore.Events.UI.UIPublic.AddEvent(Core.NETCore.Events.Enums.Events.TaskAdd)
+            End If
+        End Using
     End Sub
 
     Public Sub Edit()
         ' Grd_OnEdit also calls this without checking SetButtonLayout, so it relies on
         ' Grd.SelectedID for the row.
-        Dim item As New frmEDITask(Grd.SelectedID, iIDPartner, Ixleza.Controls.Enums.OpenModeList.edit)
-        If item.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Nacist()
-            Core.NETCore.Events.UI.UIPublic.AddEvent(Core.NETCore.Events.Enums.Events.TaskEdit)
-        End If
+        Using item As New frmEDITask(Grd.SelectedID, iIDPartner, Ixleza.Controls.Enums.OpenModeList.edit)
+            If item.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Nacist()
+                Core.NETCore.Events.UI.UIPublic.AddEvent(Core.NETCore.Events.Enums.Events.TaskEdit)
+            End If
+        End Using
     End Sub
 
     Public Sub Delete()
@@ -239,7 +241,8 @@ Public Class ctlEDIAutomatedTasks
             Core.NETCore.Events.UI.UIPublic.AddEvent(Core.NETCore.Events.Enums.Events.TaskDelete)
 
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Nacist()
         End Try
     End Sub
 
