@@ -31,7 +31,7 @@ Public Class ctlLicenceItems
             ' end gives 1, and from tomorrow gives 0. A null InvoiceFrom gives 0. Active is an
             ' empty placeholder that only carries the status icon.
             _sqltext = "SELECT" & vbTab & vbTab & vbTab & "GLOBAL_Tasks_Licences.ID, " & _
-                        vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "CASE WHEN InvoiceFrom <= GetDate() AND (InvoiceTo >=GetDate() OR InvoiceTo is null) THEN 1 ELSE 0 END as InvoiceActive, " & _
+                        vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "CASE WHEN InvoiceFrom <= GetDate() AND (InvoiceTo >= CAST(GetDate() as DATE) OR InvoiceTo is null) THEN 1 ELSE 0 END as InvoiceActive, " & _
                         vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "'' as Active, " & _
                         vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "Produkty.Kod_Zbozi as Polozka , " & _
                         vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "Produkty.Nazev_2 as Nazev, " & _
@@ -159,7 +159,7 @@ Public Class ctlLicenceItems
 
             With .Columns("Mnozstvi")
                 .Format = "#0.00"
-                .Header.Caption = "MJ"
+                .Header.Caption = "Množství"
                 .CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
                 .CellAppearance.FontData.Bold = Infragistics.Win.DefaultableBoolean.True
             End With
