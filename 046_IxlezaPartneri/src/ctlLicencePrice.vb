@@ -270,10 +270,10 @@ Public Class ctlLicencePrice
 
                 ' With ExRateDivide False, home = foreign × rate, so 4 at rate 25 gives 100. With
                 ' it True, the rate divides instead.
-                CenaMJ = IIf(ExRateDivide = False, CenaMJ_Cizi * iKurz, CenaMJ_Cizi / iKurz)
-                CenaCelkem = IIf(ExRateDivide = False, CenaCelkem_Cizi * iKurz, CenaCelkem_Cizi / iKurz)
-                CenaMJ_PoSleve = IIf(ExRateDivide = False, CenaMJ_PoSleve_Cizi * iKurz, CenaMJ_PoSleve_Cizi / iKurz)
-                CenaCelkem_PoSleve = IIf(ExRateDivide = False, CenaCelkem_PoSleve_Cizi * iKurz, CenaCelkem_PoSleve_Cizi / iKurz)
+                CenaMJ = IIf(ExRateDivide = False, CenaMJ_Cizi * iKurz, CenaMJ_Cizi / Kurz)
+                CenaCelkem = IIf(ExRateDivide = False, CenaCelkem_Cizi * iKurz, CenaCelkem_Cizi / Kurz)
+                CenaMJ_PoSleve = IIf(ExRateDivide = False, CenaMJ_PoSleve_Cizi * iKurz, CenaMJ_PoSleve_Cizi / Kurz)
+                CenaCelkem_PoSleve = IIf(ExRateDivide = False, CenaCelkem_PoSleve_Cizi * iKurz, CenaCelkem_PoSleve_Cizi / Kurz)
 
                 CenaMJ_sDPH = CenaMJ * (1 + (DPHSazba / 100))
                 CenaCelkem_sDPH = CenaCelkem * (1 + (DPHSazba / 100))
@@ -283,7 +283,7 @@ Public Class ctlLicencePrice
                 ' The discount amount is recomputed from the two totals, not read from
                 ' nmeSlevaCastka.
                 SlevaCastkaCizi = (Me.nm_Celkem_PredSlevou_BezDPH.Value) - (Me.nm_Celkem_PoSleve_BezDPH.Value)
-                SlevaCastka = IIf(ExRateDivide = False, SlevaCastkaCizi * iKurz, SlevaCastkaCizi / iKurz)
+                SlevaCastka = IIf(ExRateDivide = False, SlevaCastkaCizi * iKurz, SlevaCastkaCizi / Kurz)
 
             Else
                 CenaMJ = Me.nm_MJ_PredSlevou_BezDPH.Value
@@ -298,10 +298,10 @@ Public Class ctlLicencePrice
 
                 ' This is the inverse of the foreign branch: 100 at rate 25 gives 4 foreign when
                 ' ExRateDivide is False.
-                CenaMJ_Cizi = IIf(ExRateDivide = False, CenaMJ / iKurz, CenaMJ * iKurz)
-                CenaCelkem_Cizi = IIf(ExRateDivide = False, CenaCelkem / iKurz, CenaCelkem * iKurz)
-                CenaMJ_PoSleve_Cizi = IIf(ExRateDivide = False, CenaMJ_PoSleve / iKurz, CenaMJ_PoSleve * iKurz)
-                CenaCelkem_PoSleve_Cizi = IIf(ExRateDivide = False, CenaCelkem_PoSleve / iKurz, CenaCelkem_PoSleve * iKurz)
+                CenaMJ_Cizi = IIf(ExRateDivide = False, CenaMJ / Kurz, CenaMJ * iKurz)
+                CenaCelkem_Cizi = IIf(ExRateDivide = False, CenaCelkem / Kurz, CenaCelkem * iKurz)
+                CenaMJ_PoSleve_Cizi = IIf(ExRateDivide = False, CenaMJ_PoSleve / Kurz, CenaMJ_PoSleve * iKurz)
+                CenaCelkem_PoSleve_Cizi = IIf(ExRateDivide = False, CenaCelkem_PoSleve / Kurz, CenaCelkem_PoSleve * iKurz)
 
                 CenaMJ_Cizi_sDPH = CenaMJ_Cizi * (1 + (DPHSazba / 100))
                 CenaCelkem_Cizi_sDPH = CenaCelkem_Cizi * (1 + (DPHSazba / 100))
@@ -309,7 +309,7 @@ Public Class ctlLicencePrice
                 CenaCelkem_PoSleve_Cizi_sDPH = CenaCelkem_PoSleve_Cizi * (1 + (DPHSazba / 100))
 
                 SlevaCastka = (Me.nm_Celkem_PredSlevou_BezDPH.Value) - (Me.nm_Celkem_PoSleve_BezDPH.Value)
-                SlevaCastkaCizi = IIf(ExRateDivide = False, SlevaCastka / iKurz, SlevaCastka * iKurz)
+                SlevaCastkaCizi = IIf(ExRateDivide = False, SlevaCastka / Kurz, SlevaCastka * iKurz)
             End If
 
             ' Minusem flips the sign of every price and of the saved quantity. The discount
@@ -391,7 +391,7 @@ Public Class ctlLicencePrice
     End Sub
 
     Private Sub cboSazbaDPH_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSazbaDPH.ValueChanged
-        If Loaded = False Then Exit Sub
+        If Loaded = False Or Me.cboSazbaDPH.SelectedItem Is Nothing Then Exit Sub
         ' This runs while Loaded is still True, so nmDPHProcenta_ValueChanged recalculates once
         ' here before the lines below repeat the same pass.
         Me.nmDPHProcenta.Value = Accounting.VAT.UI.GetDPHValue(Me.cboSazbaDPH.SelectedItem.DataValue, Me.iIDPartner)
