@@ -784,7 +784,7 @@ Public Class ctlOrderConfigIntraday
                 'Ak je to PRVY riadok - vyple tlacitko Up
                 '-----------------------------------------
                 Me.IToolbar1.Tools.Item("Nahoru").SharedProps.Enabled = False
-                Me.IToolbar1.Tools.Item("Dolu").SharedProps.Enabled = True
+                Me.IToolbar1.Tools.Item("Dolu").SharedProps.Enabled = (Me.grd.Rows.Count > 1)
             ElseIf Me.grd.Selected.Rows(0).Cells("Poradi").Value = Me.grd.Rows.Count Then
                 '-----------------------------------------
                 'Ak je to POSLEDNY riadok - vyple tlacitko Down
