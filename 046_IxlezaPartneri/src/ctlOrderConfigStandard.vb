@@ -524,6 +524,7 @@ Public Class ctlOrderConfigStandard
 
         Dim objCommand As SqlClient.SqlCommand
         Dim iDoprava, iSklad, iStr, iWH, hoursF, minutesF, hours, minutes, iPoradi As Integer
+        Dim objTran As SqlClient.SqlTransaction = Nothing
 
         objCommand = New SqlClient.SqlCommand
         objCommand.Connection = Connection
@@ -540,9 +541,7 @@ Public Class ctlOrderConfigStandard
             objCommand.CommandText = "DELETE	" & _
                         "SYSTEM_Kontakty_SettingsOrder  " & _
                         "WHERE IDOrderType=" & CInt(Core.NETCore.Enums.OrderTypes.Standard) & " AND " & _
-                        "IDPartner=" & iIDPartner & "  "
-
-            objCommand.ExecuteNonQuery()
+                        "IDPartner=" & iIDPartner & "; "
 
             'konstrukce řádku gridu nepokrývá konstrukci tabulky, vložení se řeší z
             'jednotlivých řádků
@@ -573,7 +572,7 @@ Public Class ctlOrderConfigStandard
                 ' Each flag column is written as 1 only when its cell converts to the number 1
                 ' through Val, otherwise as 0. The column order of the INSERT must match the
                 ' SELECT value order below it.
-                objCommand.CommandText = "INSERT INTO SYSTEM_Kontakty_SettingsOrder  " & _
+                objCommand.CommandText &= "INSERT INTO SYSTEM_Kontakty_SettingsOrder  " & _
                     "				(" & _
                     "				IDOrderType, " & _
                     "				IDPartner, " & _
@@ -617,14 +616,17 @@ Public Class ctlOrderConfigStandard
                     "				" & minutes & ", " & _
                     "				" & IIf(Val(Row.Cells("Pouzit").Value & "") = 1, 1, 0) & ", " & _
                     "				" & IIf(Val(Row.Cells("EnableQtyAlternative").Value & "") = 1, 1, 0) & ", " & _
-                    "				" & IIf(Val(Row.Cells("EnableTimeAlternative").Value & "") = 1, 1, 0) & " "
-
-
-                objCommand.ExecuteNonQuery()
+                    "				" & IIf(Val(Row.Cells("EnableTimeAlternative").Value & "") = 1, 1, 0) & "; "
 
             Next
 
+            objTran = objCommand.Connection.BeginTransaction()
+            objCommand.Transaction = objTran
+            objCommand.ExecuteNonQuery()
+            objTran.Commit()
+
         Catch ex As Exception
+            If objTran IsNot Nothing AndAlso objTran.Connection IsNot Nothing Then objTran.Rollback()
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             Close(objCommand)
