@@ -84,6 +84,7 @@ Partial Public Class ctlPartner
 
             Catch ex As Exception
 
+                NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
             End Try
         End If
     End Sub
@@ -318,6 +319,7 @@ Partial Public Class ctlPartner
                 End If
                 Dim frmCA As New FrmCenoveAkce_Odberatel(iIDKontakt)
                 frmCA.ShowDialog()
+                frmCA.Dispose()
 
             Case "CenAkce_Dodav"
                 If NETCore.Users.AccessRightManager.OveritOpravneni(AccessRights.LoadCollectionSupplierSpecialValues) = False Then Exit Sub
@@ -327,6 +329,7 @@ Partial Public Class ctlPartner
                 End If
                 Dim frmCA As New FrmCenoveAkce_Dodavatel(iIDKontakt)
                 frmCA.ShowDialog()
+                frmCA.Dispose()
 
             Case "SetDodavatel"
                 If NETCore.Users.AccessRightManager.OveritOpravneni(AccessRights.LoadSetting_Supplier) = False Then Exit Sub
@@ -347,6 +350,7 @@ Partial Public Class ctlPartner
                 ' iIDProvozovna 0 and partner 15 pass 15, 15.
                 Dim xform As New SetingEshop(iIDKontakt, IIf(iIDProvozovna > 0, iIDProvozovna, iIDKontakt))
                 Call xform.ShowDialog()
+                xform.Dispose()
 
 
             Case "SetOdberatel"
