@@ -6,7 +6,7 @@ Public Class FrmCenoveAkce_Odberatel
     End Sub
 
     Private Sub CloseDialog() Handles CenoveAkce_Odberatel1.Close
-        ' Setting DialogResult closes a modal dialog, the same as BtnCancel.
-        Me.DialogResult = DialogResult.Cancel
+        ' A pick (Unlock, Lock, Default) closes the modal dialog with OK; BtnCancel closes it with Cancel.
+        Me.DialogResult = DialogResult.OK
     End Sub
 End Class

@@ -520,6 +520,11 @@ Public Class ctlPartneri
                     IToolbar1.Tools("GroupSetting").SharedProps.Enabled = True
                     IToolbar1.Tools("Informace").SharedProps.Enabled = True
                     IToolbar1.Tools("SendMail").SharedProps.Enabled = True
+
+                    IToolbar1.Tools("SetVlastnik").SharedProps.Enabled = True
+                    IToolbar1.Tools("SetPriceArea").SharedProps.Enabled = True
+                    IToolbar1.Tools("SetPriceList").SharedProps.Enabled = True
+                    IToolbar1.Tools("SetOrdersGroup").SharedProps.Enabled = True
                 Else
                     IToolbar1.Tools("Edit").SharedProps.Enabled = True
                     IToolbar1.Tools("Delete").SharedProps.Enabled = False
@@ -569,12 +574,12 @@ Public Class ctlPartneri
             If Ixleza.Controls.UI.MsgboxTranslated("Opravdu odstranit?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
 
             Dim drow As Infragistics.Win.UltraWinGrid.UltraGridRow
-            For Each drow In Grd.Selected.Rows
+            For Each drow In Grd.Selected.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow)().ToList()
                 Select Case Core.NETCore.Partneri.Partner.Delete(drow.Cells("ID").Value, False)
                     Case Core.NETCore.Partneri.Partner.DeleteResponse.OK
                         ' False stops the grid from asking again; confirmation was already given
                         ' above.
-                        Grd.Selected.Rows(0).Delete(False)
+                        drow.Delete(False)
                     Case Core.NETCore.Partneri.Partner.DeleteResponse.NOT_OK 'Chyba pri odstraneni kontaktu
                         Ixleza.Controls.UI.MsgboxTranslated(TSaver.TranslateObject([MethodBase].GetCurrentMethod.Name, "_Error", "Při odstranění záznamu došlo k chybě."), MsgBoxStyle.Information, Nothing, "")
                     Case Core.NETCore.Partneri.Partner.DeleteResponse.NOT_Approved 'Nema dostatek prevereni pro odstraneni kontaktu
@@ -811,6 +816,10 @@ Public Class ctlPartneri
                     Core.NETCore.Banka.BankovniDoklad.GetInterface.Show_ZavazkyPohledavky(Grd.Selected.Rows(0).Cells("ID").Value)
                 Case "DodatecneSlevy"
                     If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(Core.NETCore.Enums.Core.Opravneni.Ceny_DodatecneSlevy) Then Exit Sub
+                    If Grd.Selected.Rows.Count = 0 Then
+                        Ixleza.Controls.UI.MsgboxTranslated("Není vybrán zákazník.", MsgBoxStyle.Information, Nothing, "")
+                        Exit Sub
+                    End If
                     Dim frm As New frmPrehledSlev(Grd.Selected.Rows(0).Cells("ID").Value)
                     Core.NETCore.UserInterface.FormManager.Show(frm, Me)
 
@@ -826,11 +835,11 @@ Public Class ctlPartneri
                 Case "CenAkce_Odber"
                     'Povolit/zakazat cenove akce u odberatele
                     Dim CenAkce_Odber As New FrmCenoveAkce_Odberatel(-1)
-                    CenAkce_Odber.ShowDialog()
+                    If CenAkce_Odber.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
                     Dim IDAkce As Integer
                     Dim j As Integer
                     ' The action ID and state are read from the dialog's inner control after
-                    ' ShowDialog returns, whatever the dialog result, and written to every
+                    ' ShowDialog returns OK, and written to every
                     ' selected row.
                     IDAkce = CenAkce_Odber.CenoveAkce_Odberatel1.iIDAkce
                     For j = 0 To Grd.Selected.Rows.Count - 1
