@@ -29,7 +29,7 @@ Public Class ctlPriceListEP
         IxlezaCaption1.AddSearchColumn("Název položky", "Cizi_Nazev", False)
 
         IxlezaCaption1.AddSearchColumn("Číslo skupiny", "CisloSkupiny", True)
-        IxlezaCaption1.AddSearchColumn("Značka skupiny", "ZnackaSkupiny", False)
+        IxlezaCaption1.AddSearchColumn("Značka skupiny", "ZnackaSkupina", False)
 
     End Sub
 #End Region
@@ -363,7 +363,7 @@ Public Class ctlPriceListEP
                 Case "EditSupplierCode"
 
                     'Podminka pokud je skupina a existuje minicross.
-                    If Grd.SelectedID("IDMinicross") > 0 And Grd.SelectedID("IDSkupina") > 0 Then
+                    If Grd.SelectedID("IDMinicross") > 0 Or Grd.SelectedID("IDSkupina") > 0 Then
 
                         If NETCore.Partneri.Partner.GetNew.SupplierEditCode(Grd.SelectedID("IDMinicross")) Then
                             Nacist()
@@ -438,12 +438,13 @@ Public Class ctlPriceListEP
 
 
         Try
-            ' Opens the selected row by its ID; any exception here is swallowed.
+            ' Opens the selected row by its ID; any exception here is reported.
             Dim Frm As New frmPriceListEPItem(Grd.SelectedID, iIDDodavatel, False)
             If Frm.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 Nacist()
             End If
         Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
