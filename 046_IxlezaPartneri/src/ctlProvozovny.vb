@@ -66,6 +66,9 @@ Public Class ctlProvozovny
 
         Application.DoEvents()
 
+        Dim sqlcmd As SqlClient.SqlCommand = Nothing
+        Dim sqldtr As SqlClient.SqlDataReader = Nothing
+
         Try
 
             ' LEFT JOINs keep branches that have no contact or transport row. A missing order
@@ -89,15 +92,16 @@ Public Class ctlProvozovny
             qry = IxlezaCaptionSublist1.SQL_GetTextQry(qry)
             qry &= "  ORDER BY Nazev_Provozovny"
 
-            Dim sqlcmd As New SqlClient.SqlCommand(qry, Database.Connection)
-            Dim sqldtr As SqlClient.SqlDataReader = sqlcmd.ExecuteReader
+            sqlcmd = New SqlClient.SqlCommand(qry, Database.Connection)
+            sqldtr = sqlcmd.ExecuteReader
             Dim dt As New DataTable
             dt.Load(sqldtr)
             Grd.DataSource = dt
-            Database.Close(sqlcmd)
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
+            If sqldtr IsNot Nothing Then sqldtr.Close()
+            If sqlcmd IsNot Nothing Then Database.Close(sqlcmd)
             ' Runs even when loading fails, so Edit and Delete always match the grid's selection.
             Set_Tlacitka()
         End Try
