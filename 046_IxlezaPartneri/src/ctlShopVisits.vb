@@ -209,7 +209,7 @@ Public Class ctlShopVisits
             Partner.GetNew.Open(Grd.Selected.Rows(0).Cells("ID_Kontakt").Value & "", MethodBase.GetCurrentMethod.Module.Name.ToString & "_" & MethodBase.GetCurrentMethod.Name.ToString)
 
         Catch ex As Exception
-
+            ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
