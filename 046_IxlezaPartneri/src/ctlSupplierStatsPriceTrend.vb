@@ -95,7 +95,11 @@ Public Class ctlSupplierStatsPriceTrend
                 LastCol = D.Key
             Next
             ' Compares today's purchase price with the latest archived snapshot.
-            sql = sql & "		,	(100.0000 / Ceny_" & LastCol & ".Price) * (Produkty.Cena_Nakupni - Ceny_" & LastCol & ".Price) as Percent_Aktual " & vbLf
+            If LastCol = "" Then
+                sql = sql & "		,	CAST(NULL AS float) as Percent_Aktual " & vbLf
+            Else
+                sql = sql & "		,	(100.0000 / Ceny_" & LastCol & ".Price) * (Produkty.Cena_Nakupni - Ceny_" & LastCol & ".Price) as Percent_Aktual " & vbLf
+            End If
             ' The base set is every product ever archived for this supplier. The left joins keep
             ' products that are absent from some snapshots.
             sql = sql & "FROM	(SELECT  DISTINCT IDProduct FROM SKLAD_Produkty_BuyPriceArchivation WHERE IDSupplier=" & iID & ") PD " & vbLf
