@@ -70,11 +70,11 @@ Public Class ctlSuppplierStatsReclamation
             SQLQ = SQLQ + "" & _
                     "			sum(isnull(Prodeje.Mnozstvi,0.00)) as ProdejMJ, " & _
                     "			CASE WHEN sum(isnull(Prodeje.Mnozstvi,0.00)) = 0.00 THEN 0.00 " & _
-                    "ELSE (100 / sum(isnull(Prodeje.Mnozstvi,0.00))) * sum(isnull(REKLAMACE.mnozstvi,1.00)) " & _
+                    "ELSE (100 / sum(isnull(Prodeje.Mnozstvi,0.00))) * sum(isnull(REKLAMACE.mnozstvi,0.00)) " & _
                     "END RecPercent " & _
                     "from		SKLAD_Produkty Produkty with (nolock)   " & _
                     "			LEFT JOIN " & _
-                    "			REKLAMACE with (nolock) ON Produkty.ID = REKLAMACE.ID_Produkt " & _
+                    "			(SELECT Sum(isnull(mnozstvi,1.00)) as mnozstvi, ID_Produkt FROM REKLAMACE with (nolock) GROUP BY ID_Produkt) REKLAMACE ON Produkty.ID = REKLAMACE.ID_Produkt " & _
                     "			Left Join " & _
                     "			SKLAD_Produkty Skupiny with (nolock) ON Skupiny.ID=Produkty.ID_Parent   " & _
                     "			Left Join " & _
@@ -85,7 +85,7 @@ Public Class ctlSuppplierStatsReclamation
                     "			SKLAD_CIS_ProduktoveSkupiny PPodskupiny ON Skupiny.ID_Podskupina= PPodskupiny.ID  " & _
                     "			Left Join " & _
                     "			(SELECT Sum(Mnozstvi_Vydej) as Mnozstvi, ID_Produkt FROM DOKLADY_Polozky JOIN DOKLADY ON DOKLADy.ID=DOKLADY_Polozky.ID_Doklad  WHERE Mnozstvi_Vydej > 0  AND DOKLADY.ID_TypDokladu = 2 GROUP BY ID_Produkt ) Prodeje " & _
-                    "			ON Prodeje.ID_Produkt = REKLAMACE.ID_Produkt  " & _
+                    "			ON Prodeje.ID_Produkt = Produkty.ID  " & _
                     "WHERE		Produkty.ID > 0 AND " & _
                     "			Produkty.ID_Dodavatel=@IDDodavatel AND " & _
                     "			Prodeje.Mnozstvi > 0.00 "
