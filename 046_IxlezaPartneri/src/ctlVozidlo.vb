@@ -45,7 +45,7 @@ Public Class ctlVozidlo
     Public Property IDVozidlo() As Integer
         Get
             ' An empty list reports -1 rather than a car ID.
-            If (cboVozidlo.Items.Count > 0) Then
+            If (cboVozidlo.Items.Count > 0) AndAlso cboVozidlo.SelectedItem IsNot Nothing Then
                 Return CInt(cboVozidlo.SelectedItem.DataValue)
             Else
                 Return -1
@@ -108,7 +108,7 @@ Public Class ctlVozidlo
     Private Sub cboVozidlo_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboVozidlo.SelectionChanged
         ' Ignored until the first Nacist has run, so the ID passed in is not lost.
         If iLoaded Then
-            If cboVozidlo.Items.Count > 0 Then
+            If cboVozidlo.Items.Count > 0 AndAlso cboVozidlo.SelectedItem IsNot Nothing Then
                 iID = CInt(cboVozidlo.SelectedItem.DataValue)
             Else
                 iID = -1
@@ -124,7 +124,7 @@ Public Class ctlVozidlo
         If iIDPartner > 0 Then
             cboVozidlo.Enabled = True
 
-            If cboVozidlo.Items.Count > 0 Then
+            If cboVozidlo.Items.Count > 0 AndAlso cboVozidlo.SelectedItem IsNot Nothing Then
                 ' Only Edit is toggled here; it needs a selected item with a positive ID.
                 If cboVozidlo.SelectedItem.DataValue > 0 Then
                     cboVozidlo.ButtonsRight("Edit").Enabled = True
