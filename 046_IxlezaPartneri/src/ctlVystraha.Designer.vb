@@ -124,7 +124,7 @@ Partial Class ctlVystraha
         Me.Grd.ApprovingVisibleFields = CType(resources.GetObject("Grd.ApprovingVisibleFields"), System.Collections.Generic.List(Of String))
         Me.Grd.AutoTranslate = True
         Me.Grd.CommandTimeout = 600000
-        Me.UltraToolbarsManager1.SetContextMenuUltra(Me.Grd, "mn_PopUp")
+        Me.UltraToolbarsManager1.SetContextMenuUltra(Me.Grd, "mnPopUp1")
         Me.Grd.Cursor = System.Windows.Forms.Cursors.Default
         Me.Grd.DataSource = Me.UltraDataSource1
         Me.Grd.DefaultPageSize = 10000
