@@ -35,14 +35,17 @@ Public Class frmAddBonus
             Dim command As New SqlClient.SqlCommand("SELECT * FROM SYSTEM_Kontakty_BonusPoints WHERE ID_Document=-2 AND ID_Partner=@IDPartner", Database.Connection)
             command.Parameters.AddWithValue("@IDPartner", iIDPartner)
             Dim dt As SqlClient.SqlDataReader = command.ExecuteReader()
-            ' Only the points come from an existing record; the date is set to now only when no
-            ' record exists.
-            If dt.Read() Then
-                nmPoints.Value = Database.cSysnum(dt("Points") & "")
-            Else
-                dtFirstDate.Value = Now
-            End If
-            Database.Close(dt, command)
+            Try
+                ' Only the points come from an existing record; the date is set to now only when no
+                ' record exists.
+                If dt.Read() Then
+                    nmPoints.Value = Database.cSysnum(dt("Points") & "")
+                Else
+                    dtFirstDate.Value = Now
+                End If
+            Finally
+                Database.Close(dt, command)
+            End Try
         Catch ex As Exception
             UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
