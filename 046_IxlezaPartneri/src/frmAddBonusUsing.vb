@@ -8,6 +8,7 @@ Imports Core.NETCore.UI
 Public Class frmAddBonusUsing
     Private iIDPartner As Integer
     Private iAddNewMode As Boolean = False
+    Private bUlozeno As Boolean = False
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
@@ -58,6 +59,7 @@ Public Class frmAddBonusUsing
     Private Sub Ulozit()
         Dim sSQL As String
 
+        bUlozeno = False
         Try
             ' User and date are written only for new entries, so editing keeps the original user
             ' and time. ID_Document is always set to -1.
@@ -72,6 +74,7 @@ Public Class frmAddBonusUsing
 
             Dim oCmd As New System.Data.SqlClient.SqlCommand(sSQL, Database.Connection)
             oCmd.ExecuteNonQuery()
+            bUlozeno = True
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
@@ -101,6 +104,8 @@ Public Class frmAddBonusUsing
         If DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                ' Keeps the dialog open when the save did not succeed.
+                If Not bUlozeno Then e.Cancel = True
             Else
                 ' Keeps the dialog open so the user can correct the input.
                 e.Cancel = True
