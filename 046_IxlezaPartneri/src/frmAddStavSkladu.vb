@@ -84,6 +84,7 @@ Public Class frmAddStavSkladu
             End If
 
         Catch ex As Exception
+            DialogResult = Windows.Forms.DialogResult.None
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
         Finally
             Core.NETCore.Database.Close(cmd)
@@ -142,6 +143,7 @@ Public Class frmAddStavSkladu
 
             If ValidateForm() Then
                 Ulozit()
+                If DialogResult <> Windows.Forms.DialogResult.OK Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
