@@ -25,8 +25,11 @@ Public Class frmAllowIP
         cmd = New SqlCommand("SELECT IPAdresa FROM SHOP_BlackList where ID=@ID", NETCore.Database.Connection)
         cmd.Parameters.AddWithValue("@ID", ID)
         ' A missing row or NULL column becomes an empty string here instead of an exception.
-        sIP = Trim(cmd.ExecuteScalar() & "")
-        NETCore.Database.Close(cmd)
+        Try
+            sIP = Trim(cmd.ExecuteScalar() & "")
+        Finally
+            NETCore.Database.Close(cmd)
+        End Try
         Try
         Catch ex As Exception
         End Try
