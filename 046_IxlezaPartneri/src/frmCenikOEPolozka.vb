@@ -20,6 +20,8 @@ Public Class frmCenikOEPolozka
     End Sub
 
     Private Sub Nacist()
+        Dim oCom As SqlClient.SqlCommand = Nothing
+        Dim oDR As SqlClient.SqlDataReader = Nothing
         Try
 
             ' All three prices are in the partner's price-list currency, so the same abbreviation
@@ -28,8 +30,8 @@ Public Class frmCenikOEPolozka
             lblMena2.Text = lblMena.Text
             lblMena3.Text = lblMena.Text
 
-            Dim oCom As New SqlClient.SqlCommand("SELECT * FROM SYSTEM_Kontakty_CenikOE with (nolock) where ID=" & ID, Core.NETCore.Database.Connection)
-            Dim oDR As SqlClient.SqlDataReader = oCom.ExecuteReader
+            oCom = New SqlClient.SqlCommand("SELECT * FROM SYSTEM_Kontakty_CenikOE with (nolock) where ID=" & ID, Core.NETCore.Database.Connection)
+            oDR = oCom.ExecuteReader
 
             ' When no row has this ID, the editors keep their designer values.
             If oDR.Read = True Then
@@ -49,9 +51,10 @@ Public Class frmCenikOEPolozka
 
             End If
 
-            Core.NETCore.Database.Close(oDR, oCom)
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        Finally
+            If oCom IsNot Nothing Then Core.NETCore.Database.Close(oDR, oCom)
         End Try
     End Sub
 
