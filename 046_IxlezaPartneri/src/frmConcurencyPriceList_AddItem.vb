@@ -28,12 +28,12 @@ Public Class frmConcurencyPriceList_AddItem
     '   Nacte  Hlavicku
     '************************
     Private Sub Nacist()
+        Dim cmd As SqlClient.SqlCommand = Nothing
+        Dim SQLReader As SqlClient.SqlDataReader = Nothing
         Try
             Call Nacist_SeznamDodavatelu()
             'HLAVICKA
-            Dim cmd As SqlClient.SqlCommand
             cmd = New SqlClient.SqlCommand("SELECT * FROM SYSTEM_Kontakty_ConcurencyPriceList WHERE ID=" & Me.ID, NETCore.Database.Connection)
-            Dim SQLReader As SqlClient.SqlDataReader
             SQLReader = cmd.ExecuteReader
             ' If no row matches ID, the fields keep their designer defaults and the labels show
             ' "---".
@@ -55,13 +55,13 @@ Public Class frmConcurencyPriceList_AddItem
 
             End If
 
-            Call Core.NETCore.Database.Close(SQLReader, cmd)
-
             'POMOCNA TLACITKA
             Call SetTlacitka()
 
         Catch ex As Exception
             Call Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+        Finally
+            If cmd IsNot Nothing Then Call Core.NETCore.Database.Close(SQLReader, cmd)
         End Try
     End Sub
 
@@ -99,8 +99,9 @@ Public Class frmConcurencyPriceList_AddItem
             scmd.Parameters.AddWithValue("@Dodavatel", Strings.Left(cboDodavatel.Text, 50))
             scmd.ExecuteNonQuery()
         Catch ex As Exception
-            ' A failed save is reported here, but the form still closes with OK.
+            ' A failed save is reported here and the result is reset, so the form stays open.
             Call Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            DialogResult = Windows.Forms.DialogResult.None
         Finally
             Call Core.NETCore.Database.Close(scmd)
         End Try
@@ -124,6 +125,9 @@ Public Class frmConcurencyPriceList_AddItem
         If DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Call Ulozit()
+                If DialogResult = Windows.Forms.DialogResult.None Then
+                    e.Cancel = True
+                End If
             Else
                 DialogResult = Windows.Forms.DialogResult.None
                 e.Cancel = True
