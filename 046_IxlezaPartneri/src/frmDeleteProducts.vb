@@ -30,6 +30,7 @@ Public Class frmDeleteProducts
         Dim cmd As New SqlClient.SqlCommand
         cmd.Connection = Core.NETCore.Database.Connection
         cmd.CommandTimeout = 300000
+        Dim tran As SqlClient.SqlTransaction = Nothing
         Try
             cmd.CommandText = ""
             cmd.CommandText &= "DECLARE @IDDod int ; SET @IDDod =  " & iID & " "
@@ -61,8 +62,12 @@ Public Class frmDeleteProducts
             cmd.CommandText &= "DELETE     SKLAD_Produkty_VazaneProdukty FROM SKLAD_Produkty_VazaneProdukty JOIN @IDs IDs ON IDs.ID=SKLAD_Produkty_VazaneProdukty.ID_Produkt "
             cmd.CommandText &= "DELETE     SKLAD_Produkty FROM SKLAD_Produkty JOIN @IDs IDs ON IDs.ID=SKLAD_Produkty.ID "
 
+            tran = cmd.Connection.BeginTransaction()
+            cmd.Transaction = tran
             cmd.ExecuteNonQuery()
+            tran.Commit()
         Catch ex As Exception
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
             ' Cancel serves as the failure flag: RunWorkerCompleted sees e.Cancelled and
             ' re-enables BtnOK for a retry.
