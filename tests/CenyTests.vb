@@ -402,6 +402,31 @@ Public Class CenyTests
         End Try
     End Sub
 
+    ''' <summary>A supplier's level prices imported with the lock lock the group (whose lock the generators read), not the supplier's product.</summary>
+    <Fact>
+    Public Sub PriceMgm_LevelPricesImportedForASupplierLockTheirGroup()
+        Dim Soubor = System.IO.Path.Combine(System.IO.Path.GetTempPath, "ceny043pc-" & Diagnostics.Process.GetCurrentProcess.Id & ".csv")
+        System.IO.File.WriteAllText(Soubor, "Skupina;Znacka;Rabat" & vbCrLf & "CT-100;CTBRAND;12" & vbCrLf, Text.Encoding.UTF8)
+        Try
+            Using F = Open(Function() New IxleZa.Ceny.frmPriceManager)
+                Dim Struktura = Spravce(F, Dodavatel)
+                Dialogs(Sub() Tool(Struktura, "ImportPC"),
+                        Sub(Dlg)
+                            Find(Of Core.ctlDataSource)(Dlg, "CtlDataSource1").SelectDataFile(Soubor, "", Core.ctlDataSource.ImportType.CSV)
+                            Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "cbo_Vyrobce").SelectedIndex = 1
+                            Find(Of UltraGrid)(Dlg, "Grd").Rows(0).Cells("Editor").Value = "Rabat"
+                            Find(Of CheckBox)(Dlg, "chkZamknout").Checked = True
+                            Find(Of Button)(Dlg, "BtnControl").PerformClick()
+                        End Sub,
+                        Sub(Dlg) Dlg.DialogResult = DialogResult.OK)
+            End Using
+            Assert.Equal(1, CInt(Value("SELECT isnull(ZamekMOC,0) FROM SKLAD_Produkty WHERE ID=@ID", Skupina)))
+            Assert.Equal(0, CInt(Value("SELECT isnull(ZamekMOC,0) FROM SKLAD_Produkty WHERE ID=@ID", Produkt)))
+        Finally
+            System.IO.File.Delete(Soubor)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PriceMgm_MarginsClearedAfterABackupComeBackFromIt()
         Value("INSERT INTO SYSTEM_Kontakty_Ceny_Marze (ID_Kontakt, ID_Skupina, ID_Skupina_Typ, Marze_Procenta) VALUES (@ID, -1, -1, 22)", Dodavatel)
