@@ -35,7 +35,7 @@ Public Class Tisk_Seznam
 
     Public Sub Print()
         ' nm_Kopie limits copies to 1 through 10000.
-        Core.Printing.Print.Print(CboDokument.SelectedItem.DataValue, "Faktura : " & i_DokladOdberatel, Tag,
+        Core.Printing.Print.Print(CboDokument.SelectedItem.DataValue, "Faktura : " & i_DokladCislo, Tag,
                                   "", "", "", "",
                                   Core.CurrentConnection.mdCurrent.User.UserName,
                                   CboTiskarna.SelectedItem.DataValue,
@@ -145,7 +145,7 @@ Public Class Tisk_Seznam
 
     Private Sub BtnNahled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNahled.Click
         Try
-            ' Unlike Print, the caption here uses the document number, not the customer name.
+            ' Like Print, the caption here uses the document number.
             Core.Printing.Print.NahledTisk(CboDokument.SelectedItem.DataValue, Tag, "", "", "", "", CboTiskarna.SelectedItem.DisplayText,, "Faktura : " & i_DokladCislo)
 
         Catch ex As Exception
@@ -155,6 +155,6 @@ Public Class Tisk_Seznam
     End Sub
 
     Private Sub BtnSeting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSeting.Click
-        Core.Printing.UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
+        If CboDokument.SelectedItem IsNot Nothing Then Core.Printing.UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
     End Sub
 End Class
