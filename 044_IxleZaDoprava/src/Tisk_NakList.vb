@@ -59,7 +59,11 @@ Public Class Tisk_NakList
     ''' The button's DialogResult is OK, so a modal dialog closes after printing.
     ''' </summary>
     Private Sub BtnTisk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTisk.Click
-        Print()
+        Try
+            Print()
+        Catch ex As Exception
+            UI.MsgboxTranslated(Err.Description)
+        End Try
     End Sub
 
     Private Sub CboDokument_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboDokument.ValueChanged
@@ -159,7 +163,7 @@ Public Class Tisk_NakList
     End Sub
 
     Private Sub BtnSeting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSeting.Click
-        Printing.UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
+        If CboDokument.SelectedItem IsNot Nothing Then Printing.UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
     End Sub
 
 End Class
