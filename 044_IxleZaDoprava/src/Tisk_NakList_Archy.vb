@@ -34,7 +34,11 @@ Public Class Tisk_NakList_Archy
     End Sub
 
     Private Sub BtnTisk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTisk.Click
-        Print()
+        Try
+            Print()
+        Catch ex As Exception
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+        End Try
     End Sub
 
     ''' <summary>
@@ -100,6 +104,6 @@ Public Class Tisk_NakList_Archy
     End Sub
 
     Private Sub BtnSeting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSeting.Click
-        UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
+        If CboDokument.SelectedItem IsNot Nothing Then UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
     End Sub
 End Class
