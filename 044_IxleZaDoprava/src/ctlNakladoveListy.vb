@@ -324,9 +324,11 @@ Public Class ctlNakladoveListy
             UltraToolbarsManager1.Tools("Edit").SharedProps.Enabled = True
             UltraToolbarsManager1.Tools("Delete").SharedProps.Enabled = True
             ' Appending "" turns a DBNull ID_Doklad into an empty string, which Val reads as 0, so
-            ' notes with no linked document leave Vazba unchanged.
+            ' notes with no linked document disable Vazba.
             If Val(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & "") > 0 Then
                 UltraToolbarsManager1.Tools("Vazba").SharedProps.Enabled = True
+            Else
+                UltraToolbarsManager1.Tools("Vazba").SharedProps.Enabled = False
             End If
         End If
     End Sub
@@ -620,7 +622,9 @@ Public Class ctlNakladoveListy
         Dim Znaky_Za As String = ""
         Dim Rs As SqlClient.SqlDataReader = Nothing
         Try
-            cmd.CommandText = "SELECT * from DOPRAVA_CIS_SeznamDoprav WITH (NOLOCK) WHERE ID=" & cDopravaID
+            Dim sPole As String = If(cTypRady = c_Typ_Rady.c_CarovyKod, "s_CarKod_Vyuzito", "s_CisRada_Vyuzito")
+            cmd.CommandText = "UPDATE DOPRAVA_CIS_SeznamDoprav SET " & sPole & " = " & sPole & " + 1 OUTPUT deleted.* WHERE ID=@ID"
+            cmd.Parameters.AddWithValue("@ID", cDopravaID)
             Rs = cmd.ExecuteReader
             If Rs.Read Then
                 If cTypRady = c_Typ_Rady.c_NakladovyList Then
@@ -634,9 +638,8 @@ Public Class ctlNakladoveListy
                     Pocet_Mist = Val(Rs.Item("s_CarKod_PocetMist") & "")
                     Vyuzito = Val(Rs.Item("s_CarKod_Vyuzito") & "")
                 End If
-                ' Vyuzito was read before this increment, so the number returned is the value
-                ' before the increment.
-                UpdateCiselnaRada(cDopravaID, cTypRady)
+                ' deleted.* is the row as it was before the increment, so the number returned is
+                ' the value before the increment.
             Else
                 ' An unknown transport ID returns "" and the counter is left alone.
                 zl_Get_CiselnaRada = ""
@@ -836,8 +839,8 @@ Public Class ctlNakladoveListy
         For i = 0 To Grd.Selected.Rows.Count - 1
             If Not Grd.Selected.Rows(i).IsFilteredOut Then
                 ' A barcode is asked for only when the transport of the linked document requires
-                ' one, so the row needs an ID_Doklad.
-                If Core.NETCore.Dopravy.Doprava.DotazNa_CarovyKod(Doklady.Vydane.Doklad.IDDoprava(CInt(Grd.Selected.Rows(i).Cells("ID_Doklad").Value))) Then
+                ' one, so a note with no linked document asks nothing.
+                If Core.NETCore.Dopravy.Doprava.DotazNa_CarovyKod(Doklady.Vydane.Doklad.IDDoprava(CInt(Val(Grd.Selected.Rows(i).Cells("ID_Doklad").Value & "")))) Then
                     Dim frmCode As New BarCodeReader
                     frmCode.Popis = "Číslo NL: " & Trim(Grd.Selected.Rows(i).Cells("Cislo").Value & "") & vbLf & _
                                     "Doprava:  " & Trim(Grd.Selected.Rows(i).Cells("Doprava").Value & "") & vbLf & _
