@@ -103,14 +103,14 @@ Public Class DopravaTests
     End Function
 
     ''' <summary>Types the recipient, town, amount, transport and currency into the dialog and presses OK.</summary>
-    Private Shared Function Fill(Mesto As String, Doprava As Integer) As Action(Of Form)
+    Private Shared Function Fill(Mesto As String, Doprava As Integer, Optional Mena As Object = 1) As Action(Of Form)
         Return Sub(Dlg)
                    Find(Of Control)(Dlg, "Prijemce_Nazev").Text = Prijemce
                    Find(Of Control)(Dlg, "Prijemce_Mesto").Text = Mesto
                    Find(Of Control)(Dlg, "Prijemce_PSC").Text = "602 00"
                    Find(Of UltraNumericEditor)(Dlg, "Hodnota_Castka").Value = 1250
                    Find(Of UltraComboEditor)(Dlg, "CboDoprava").Value = Doprava
-                   Find(Of UltraComboEditor)(Dlg, "CboMena").Value = 1
+                   Find(Of UltraComboEditor)(Dlg, "CboMena").Value = Mena
                    Find(Of Button)(Dlg, "BtnOK").PerformClick()
                End Sub
     End Function
@@ -174,6 +174,19 @@ Public Class DopravaTests
                                                           Find(Of Button)(Dlg, "BtnStorno").PerformClick()
                                                       End Sub, Answer(DialogResult.OK))
             Assert.Contains("Není definovám dopravce!", Texts(1))
+            Assert.Equal(Radky, CInt(Value("SELECT count(*) FROM DOPRAVA_NakladoveListy")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NAKLISTY_ListWhoseSaveFailsStaysOpen()
+        Dim Radky = CInt(Value("SELECT count(*) FROM DOPRAVA_NakladoveListy"))
+        Using F = Open()
+            ' No currency: the save fails and says so, the dialog stays open, and Storno drops the new row.
+            Dialogs(Sub() Tool(F, "Add"), Sub(Dlg)
+                                              Fill("Brno", 1, Nothing)(Dlg)
+                                              Find(Of Button)(Dlg, "BtnStorno").PerformClick()
+                                          End Sub, Answer(DialogResult.OK))
             Assert.Equal(Radky, CInt(Value("SELECT count(*) FROM DOPRAVA_NakladoveListy")))
         End Using
     End Sub
