@@ -55,7 +55,11 @@ Partial Public Class BankParser
                     ' a current culture with a comma decimal separator.
                     Polozka.Castka = CDbl(xmlNtry.SelectSingleNode("/x:Ntry/x:Amt", nsMgr).InnerText.Replace(".", ","))
                 ElseIf DebetKredit = "DBIT" Then
-                    Polozka.SwiftProtistrana = xmlNtry.SelectSingleNode("/x:Ntry/x:NtryDtls/x:TxDtls/x:RltdAgts/x:CdtrAgt/x:FinInstnId/x:BIC", nsMgr).InnerText
+                    Try
+                        Polozka.SwiftProtistrana = xmlNtry.SelectSingleNode("/x:Ntry/x:NtryDtls/x:TxDtls/x:RltdAgts/x:CdtrAgt/x:FinInstnId/x:BIC", nsMgr).InnerText
+                    Catch ex As Exception
+                        Polozka.SwiftProtistrana = ""
+                    End Try
                     Try
                         Polozka.IBANProtistrana = xmlNtry.SelectSingleNode("/x:Ntry/x:NtryDtls/x:TxDtls/x:RltdPties/x:CdtrAcct/x:Id/x:IBAN", nsMgr).InnerText
                     Catch ex As Exception
@@ -70,12 +74,12 @@ Partial Public Class BankParser
                 End If
 
                 ' Four parts mean a leading slash and three prefixed symbols, e.g.
-                ' "/VS123/SS456/KS0308" gives "", "VS123", "SS456", "KS0308"; Remove(0, 2) drops
+                ' "/VS123/SS456/KS0308" gives "", "VS123", "SS456", "KS0308"; Mid from 3 drops
                 ' the two-letter prefix before Val.
                 If PolozkaDetaily IsNot Nothing AndAlso PolozkaDetaily.Length = 4 Then
-                    Polozka.SymbolVariabilni = Val(PolozkaDetaily(1).Remove(0, 2))
-                    Polozka.SymbolKonstantni = Val(PolozkaDetaily(3).Remove(0, 2))
-                    Polozka.SymbolSpecificky = Val(PolozkaDetaily(2).Remove(0, 2))
+                    Polozka.SymbolVariabilni = Val(Mid(PolozkaDetaily(1), 3))
+                    Polozka.SymbolKonstantni = Val(Mid(PolozkaDetaily(3), 3))
+                    Polozka.SymbolSpecificky = Val(Mid(PolozkaDetaily(2), 3))
                 ElseIf PolozkaDetaily IsNot Nothing AndAlso PolozkaDetaily.Length = 1 Then
                     Polozka.SymbolVariabilni = Val(PolozkaDetaily(0))
                     Polozka.SymbolKonstantni = 0
