@@ -454,7 +454,7 @@ Public Class BankaTests
                 Find(Of Infragistics.Win.Misc.UltraButton)(E, "BtnOK").PerformClick()
             End Using
             Dim Soubor = IO.Directory.GetFiles(Slozka).Single
-            Assert.Equal("KB_" & CDate(Value("SELECT Datum FROM BANKA_Prikazy WHERE ID=@ID", ID)).ToString("ddMMyyyy_hhmm") & "_2501234567_2600.kpc", IO.Path.GetFileName(Soubor).TrimStart("\"c))
+            Assert.Equal("KB_" & CDate(Value("SELECT Datum FROM BANKA_Prikazy WHERE ID=@ID", ID)).ToString("ddMMyyyy_HHmm") & "_2501234567_2600.kpc", IO.Path.GetFileName(Soubor).TrimStart("\"c))
             Assert.Contains("19-2000145399 121000 1045 08000308 0 AV:Dodavatel Banka", IO.File.ReadAllLines(Soubor, System.Text.Encoding.GetEncoding(1250)))
             Assert.Equal(1, CInt(Value("SELECT Export FROM BANKA_Prikazy WHERE ID=@ID", ID)))
         Finally
