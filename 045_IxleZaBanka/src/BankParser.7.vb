@@ -407,8 +407,8 @@ Partial Public Class BankParser
                     Vypis.ObratDebet = 0
                     Vypis.ObratKredit = 0
                     Vypis.Zustatek = 0
-                    Vypis.ZustatekKonec = IIf(Mid(arr(iPorRadek), 75, 1) = "-", -1 * GetABOMoney(Mid(arr(iPorRadek), 61, 14)), GetABOMoney(Mid(arr(iPorRadek), 61, 14)))
-                    Vypis.ZustatekPocatek = IIf(Mid(arr(iPorRadek), 60, 1) = "-", -1 * GetABOMoney(Mid(arr(iPorRadek), 46, 14)), GetABOMoney(Mid(arr(iPorRadek), 46, 14)))
+                    Vypis.ZustatekKonec = IIf(Mid(arr(iPorRadek), 75, 1) = "-", -1 * GetABOMoney(Mid(arr(iPorRadek), 63, 14)), GetABOMoney(Mid(arr(iPorRadek), 63, 14)))
+                    Vypis.ZustatekPocatek = IIf(Mid(arr(iPorRadek), 60, 1) = "-", -1 * GetABOMoney(Mid(arr(iPorRadek), 48, 14)), GetABOMoney(Mid(arr(iPorRadek), 48, 14)))
 
                     ' The currency comes only from the file path, not from the file contents. The
                     ' whole path is searched, and EUR is checked before USD and PLN. Any other
