@@ -145,8 +145,8 @@ Partial Public Class BankParser
                     ' Each balance is a 14-digit amount followed by its sign character, at 60 for
                     ' the opening balance and 75 for the closing one. Any sign other than "-" is
                     ' read as positive.
-                    Vypis.ZustatekKonec = IIf(Mid(lines(i), 75, 1) = "-", -1 * GetABOMoney(Mid(lines(i), 61, 14)), GetABOMoney(Mid(lines(i), 61, 14)))
-                    Vypis.ZustatekPocatek = IIf(Mid(lines(i), 60, 1) = "-", -1 * GetABOMoney(Mid(lines(i), 46, 14)), GetABOMoney(Mid(lines(i), 46, 14)))
+                    Vypis.ZustatekKonec = IIf(Mid(lines(i), 75, 1) = "-", -1 * GetABOMoney(Mid(lines(i), 63, 14)), GetABOMoney(Mid(lines(i), 63, 14)))
+                    Vypis.ZustatekPocatek = IIf(Mid(lines(i), 60, 1) = "-", -1 * GetABOMoney(Mid(lines(i), 48, 14)), GetABOMoney(Mid(lines(i), 48, 14)))
 
                     ' The test runs on the full path, not just the file name, so a directory
                     ' containing "_EUR" also selects euro. Otherwise the currency comes from the
@@ -429,8 +429,8 @@ Partial Public Class BankParser
                     Vypis.ObratDebet = 0
                     Vypis.ObratKredit = 0
                     Vypis.Zustatek = 0
-                    Vypis.ZustatekKonec = IIf(Mid(lines(i), 75, 1) = "-", -1 * GetABOMoney(Mid(lines(i), 61, 14)), GetABOMoney(Mid(lines(i), 61, 14)))
-                    Vypis.ZustatekPocatek = IIf(Mid(lines(i), 60, 1) = "-", -1 * GetABOMoney(Mid(lines(i), 46, 14)), GetABOMoney(Mid(lines(i), 46, 14)))
+                    Vypis.ZustatekKonec = IIf(Mid(lines(i), 75, 1) = "-", -1 * GetABOMoney(Mid(lines(i), 63, 14)), GetABOMoney(Mid(lines(i), 63, 14)))
+                    Vypis.ZustatekPocatek = IIf(Mid(lines(i), 60, 1) = "-", -1 * GetABOMoney(Mid(lines(i), 48, 14)), GetABOMoney(Mid(lines(i), 48, 14)))
                     ' The 8 characters at 115 are placed in front of the account number returned
                     ' by GetABOAccount.
                     Vypis.IBAN = Mid(lines(i), 115, 8) & Vypis.UcetCislo
