@@ -146,8 +146,8 @@ Partial Public Class BankParser
                     Vypis.Zustatek = 0
                     ' Each balance's sign is the character right after its 14-digit amount: column
                     ' 75 for the closing balance and column 60 for the opening one.
-                    Vypis.ZustatekKonec = IIf(Mid(s(i), 75, 1) = "-", -1 * GetABOMoney(Mid(s(i), 61, 14)), GetABOMoney(Mid(s(i), 61, 14)))
-                    Vypis.ZustatekPocatek = IIf(Mid(s(i), 60, 1) = "-", -1 * GetABOMoney(Mid(s(i), 46, 14)), GetABOMoney(Mid(s(i), 46, 14)))
+                    Vypis.ZustatekKonec = IIf(Mid(s(i), 75, 1) = "-", -1 * GetABOMoney(Mid(s(i), 63, 14)), GetABOMoney(Mid(s(i), 63, 14)))
+                    Vypis.ZustatekPocatek = IIf(Mid(s(i), 60, 1) = "-", -1 * GetABOMoney(Mid(s(i), 48, 14)), GetABOMoney(Mid(s(i), 48, 14)))
 
                     ' Currency is looked up from the account number parsed just above, so this
                     ' must stay after UcetCislo is set.
@@ -272,8 +272,8 @@ Partial Public Class BankParser
                     Vypis.ObratDebet = 0
                     Vypis.ObratKredit = 0
                     Vypis.Zustatek = 0
-                    Vypis.ZustatekKonec = IIf(Mid(s(i), 75, 1) = "-", -1 * GetABOMoney(Mid(s(i), 61, 14)), GetABOMoney(Mid(s(i), 61, 14)))
-                    Vypis.ZustatekPocatek = IIf(Mid(s(i), 60, 1) = "-", -1 * GetABOMoney(Mid(s(i), 46, 14)), GetABOMoney(Mid(s(i), 46, 14)))
+                    Vypis.ZustatekKonec = IIf(Mid(s(i), 75, 1) = "-", -1 * GetABOMoney(Mid(s(i), 63, 14)), GetABOMoney(Mid(s(i), 63, 14)))
+                    Vypis.ZustatekPocatek = IIf(Mid(s(i), 60, 1) = "-", -1 * GetABOMoney(Mid(s(i), 48, 14)), GetABOMoney(Mid(s(i), 48, 14)))
 
                     Vypis.Mena = Currency.Currency(InterniUcty.IDMena(Vypis.UcetCislo))
 
