@@ -140,10 +140,10 @@ Partial Public Class BankParser
                         ' closes an item; fields left over after the last full item are never
                         ' added.
                         TempVstup = TempVstup & Radek
-                        ' The leading "|" leaves TempPolozka(0) empty, so TempPolozka(k) is the
+                        ' The leading separator leaves TempPolozka(0) empty, so TempPolozka(k) is the
                         ' k-th element, e.g. element 6 is the amount; elements 19, 20 and 45 are
                         ' not read.
-                        TempPolozka = Split("|" & TempVstup, "|")
+                        TempPolozka = Split(vbNullChar & TempVstup, vbNullChar)
 
                         'Create Item
                         Dim Polozka As New Polozka
@@ -208,7 +208,7 @@ Partial Public Class BankParser
                         TempVstup = ""
                     Else
                         'Zde se skládají jednotlivé elementy položky, jejichž počet je 45.
-                        TempVstup = TempVstup & Radek & "|"
+                        TempVstup = TempVstup & Radek & vbNullChar
                     End If
 
                     'ITerační index, který odpovídá aktuální hodnotě.
