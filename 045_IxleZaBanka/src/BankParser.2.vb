@@ -96,9 +96,9 @@ Partial Public Class BankParser
                     ' A trailing record with fewer than 45 fields is never added.
                     If iCitac Mod 45 = 0 Then
                         radkaCSV = radkaCSV & radka
-                        ' The leading "|" puts field k of the record at index k (1 to 45). Indexes
+                        ' The leading separator puts field k of the record at index k (1 to 45). Indexes
                         ' 19, 20 and 45 are not read.
-                        radkaCSV2 = Split("|" & radkaCSV, "|")
+                        radkaCSV2 = Split(vbNullChar & radkaCSV, vbNullChar)
                         polozka = New Polozka()
 
                         With polozka
@@ -153,7 +153,7 @@ Partial Public Class BankParser
                         ' land at the right indexes.
                         radkaCSV = ""
                     Else
-                        radkaCSV = radkaCSV & radka & "|"
+                        radkaCSV = radkaCSV & radka & vbNullChar
                     End If
                     iCitac = iCitac + 1
                 End If
