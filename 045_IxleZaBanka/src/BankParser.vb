@@ -49,7 +49,7 @@ Partial Public Class BankParser
 
                     ' The header is parsed only once, at field 15. Later fields are read to EOF
                     ' but ignored. A file with fewer than 15 fields leaves Vypis unchanged and
-                    ' still returns Nacten.
+                    ' returns Chyba.
                     Case 15
                         ZpracovanyRadek = ZpracovanyRadek & Radek
 
@@ -108,6 +108,7 @@ Partial Public Class BankParser
             Loop
 
             FileClose(1)
+            If IdxRadku <= 15 Then Return ErrRetCode.Chyba
             Return ErrRetCode.Nacten
 
         Catch ex As Exception
