@@ -61,6 +61,7 @@ Partial Public Class BankParser
             Loop
 
             FileClose(1)
+            If iRadkaCSV <= 15 Then Return ErrRetCode.Chyba
             Return ErrRetCode.Nacten
         Catch ex As Exception
             ' Any failure returns Chyba, but header fields assigned before it stay set on Vypis.
