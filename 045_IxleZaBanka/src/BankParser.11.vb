@@ -104,6 +104,7 @@ Partial Public Class BankParser
                     End If
                 End If
             End While
+            sr.Close()
 
 
             For Each x In pl
@@ -216,8 +217,6 @@ Partial Public Class BankParser
                 poc += 1
                 Polozky.Add(tmpPol)
             Next
-
-            sr.Close()
 
             Return ErrRetCode.Nacten
         Catch ex As Exception
