@@ -225,14 +225,14 @@ Public Class BankaTests
     ''' A CitiBank CZ statement (csv, version 0) as the parser reads it: 15 header fields (account,
     ''' name, period, balances, numbers of debit and credit items), then 45 fields an item.
     ''' </summary>
-    Private Shared Function Vypis(Soubor As String) As String
+    Private Shared Function Vypis(Soubor As String, Optional Zprava As String = "") As String
         Dim Dnes = Date.Today.ToString("ddMMyyyy")
         Dim Hlavicka = {"H", "2501234567", "Firma", "1", Dnes, Dnes, "", "", "", "", "10000", "1", "8790", "0", "8790"}
         Dim Polozka(44) As String
         For i = 0 To 44 : Polozka(i) = "" : Next
         Polozka(0) = "P" : Polozka(1) = "1" : Polozka(2) = "2501234567" : Polozka(3) = "P045" : Polozka(4) = "R0451234"
         Polozka(5) = Dnes : Polozka(6) = "1210" : Polozka(7) = "1" : Polozka(8) = "19" : Polozka(9) = "2000145399" : Polozka(10) = "0800"
-        Polozka(11) = "308" : Polozka(12) = "1045" : Polozka(13) = "0" : Polozka(14) = "Dodavatel Banka" : Polozka(37) = "1210"
+        Polozka(11) = "308" : Polozka(12) = "1045" : Polozka(13) = "0" : Polozka(14) = "Dodavatel Banka" : Polozka(15) = Zprava : Polozka(37) = "1210"
         IO.File.WriteAllText(Soubor, String.Join(",", Hlavicka.Concat(Polozka).Select(Function(v) """" & v & """")) & vbCrLf)
         Return Soubor
     End Function
@@ -297,6 +297,32 @@ Public Class BankaTests
         WaitFor(Function() Platba() IsNot Nothing)
         Assert.Equal("Dodavatel Banka", Platba().Cells("Nazev_Firmy").Value & "")
         Assert.Equal(-1210.0, CDbl(Platba().Cells("Castka").Value))
+    End Sub
+
+    <Fact>
+    Public Sub BANK_VYPIS_SouborSeCteNaSvychMistech()
+        ' A CitiBank item whose message holds "|" keeps its later fields in place, and the ABO
+        ' header's balances (14 digits in haléře at 46 and 61) are read whole: 10 000 and 8 790.
+        Dim Soubor = Vypis(IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-zprava-" & Diagnostics.Process.GetCurrentProcess.Id & ".csv"), "FV|045")
+        Dim Abo = IO.Path.ChangeExtension(Soubor, ".gpc")
+        Dim Dnes = Date.Today.ToString("ddMMyy")
+        IO.File.WriteAllText(Abo, "0740000002501234567Firma               " & Dnes & "00000001000000+00000000879000+000000001210000000000000000000001" & Dnes & Space(14) & vbCrLf)
+        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+        Try
+            Dim Polozka = New IxleZa.Banka.Vypis(Soubor, IxleZa.Banka.e_Banky.CitiBank_CZ_csv_ver0).Polozky(0)
+            Assert.Equal("FV|045", Polozka.ZpravaPrijemci_1)
+            Assert.Equal(1210.0, Polozka.CastkaVeMenePlatby)
+            For Each Filtr As IxleZa.Banka.e_Banky In {IxleZa.Banka.e_Banky.FIO_GPC, IxleZa.Banka.e_Banky.CS_ABO_GPC}
+                Dim V As New IxleZa.Banka.Vypis(Abo, Filtr)
+                Assert.Equal(10000.0, V.ZustatekPocatek)
+                Assert.Equal(8790.0, V.ZustatekKonec)
+            Next
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Kultura
+            IO.File.Delete(Soubor)
+            IO.File.Delete(Abo)
+        End Try
     End Sub
 
     <Fact>
