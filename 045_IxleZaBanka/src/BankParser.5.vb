@@ -315,7 +315,7 @@ Partial Public Class BankParser
         Dim oRead As StreamReader = Nothing
 
         Try
-            oRead = New StreamReader(Soubor, System.Text.Encoding.ASCII)
+            oRead = New StreamReader(Soubor, System.Text.Encoding.GetEncoding(1250))
             Dim Data As String
             Dim vsData As String()
             Data = oRead.ReadToEnd
