@@ -74,8 +74,8 @@ Public Class Synaptic_Banka_Zavazky
                 Case AxFindBar1.FilterValue
                     ' The amount bounds apply to Castka, which is the absolute remaining amount,
                     ' not the invoiced total.
-                    Dim pom2 As String = " WHERE Castka>=" & AxFindBar1.FilterValueFrom & "  AND " & _
-                                         "Castka <=" & AxFindBar1.FilterValueTo & " "
+                    Dim pom2 As String = " WHERE Castka>=@ValueFrom  AND " & _
+                                         "Castka <=@ValueTo "
                     Pom = "SELECT * from (" & Pom & ") DTBLCASTKA " & pom2
             End Select
 
@@ -88,6 +88,10 @@ Public Class Synaptic_Banka_Zavazky
                 ' The search text is wrapped in wildcards on both sides, so "abc" becomes "%abc%"
                 ' and matches anywhere in the symbol or company name.
                 _Adapter.SelectCommand.Parameters.AddWithValue("@FindedText", "%" & AxFindBar1.FindedText & "%")
+            End If
+            If AxFindBar1.FilterValue Then
+                _Adapter.SelectCommand.Parameters.AddWithValue("@ValueFrom", AxFindBar1.FilterValueFrom)
+                _Adapter.SelectCommand.Parameters.AddWithValue("@ValueTo", AxFindBar1.FilterValueTo)
             End If
 
             Dim _DataSet As New DataSet
