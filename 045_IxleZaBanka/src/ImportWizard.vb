@@ -315,7 +315,7 @@ Public Class ImportWizard
 #Region " Step 3 "
 
     Private Sub Step3()
-        Me.VP.SaveToDB()
+        If Me.VP.SaveToDB() = -1 Then Me.BtnFwd.Enabled = False
     End Sub
 
 #End Region
