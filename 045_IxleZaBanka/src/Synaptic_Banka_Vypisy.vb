@@ -296,7 +296,7 @@ Public Class Synaptic_Banka_Vypisy
             NETCore.Banka.BankovniDoklad.GetInterface.Open(CType(Grd.Selected.Rows(0).Cells("ID").Value, Integer))
 
         Catch ex As Exception
-
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
 
     End Sub
