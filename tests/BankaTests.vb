@@ -412,6 +412,18 @@ Public Class BankaTests
     End Sub
 
     <Fact>
+    Public Sub BANK_VYPIS_NovaPlatbaUlozenaPredPrirazenimDrziDatum()
+        ' A new item dated three days ago: "Přiřadit doklad" saves it (Yes) and reloads the form,
+        ' which keeps the entered date, so OK stores that date again, not the current one.
+        Dim F = NovaPlatba(164, "5")
+        Dim ID = CInt(Value("SELECT max(ID) FROM BANKA_Vypisy_Polozky"))
+        Find(Of Infragistics.Win.UltraWinSchedule.UltraCalendarCombo)(F, "DTDatum").Value = Date.Today.AddDays(-3)
+        Modal(Of Core.EditorZaznamu)(Sub() Find(Of Button)(F, "BtnPridat").PerformClick(), Sub(d) d.Close())
+        InventuraTests.Klik(Find(Of Control)(F, "btnAccept"))
+        Assert.Equal(Date.Today.AddDays(-3), CDate(Value("SELECT Datum_Splatnost FROM BANKA_Vypisy_Polozky WHERE ID=@ID", ID)).Date)
+    End Sub
+
+    <Fact>
     Public Sub BANK_VYPIS_AutomatickeParovaniPodleVS()
         ' An item saved with VS 20260303 keeps it as that number; the list's automatic pairing
         ' (Sparovat_BankUhrady) finds the unpaid invoice of that variable symbol and pays it.
