@@ -95,6 +95,14 @@ Public Class BankaTests
     End Sub
 
     <Fact>
+    Public Sub ZavazekSeDvemaZapoctyJeKUhradeJednou()
+        ' ZAVAZKY_SEZNAM_PLATIT: a liability with two offset rows (DOKLADY_Zapocty) is listed once.
+        Insert("DOKLADY_Zapocty", "INSERT INTO DOKLADY_Zapocty (ID_Doklad) VALUES (" & Zavazek & ")")
+        Insert("DOKLADY_Zapocty", "INSERT INTO DOKLADY_Zapocty (ID_Doklad) VALUES (" & Zavazek & ")")
+        Assert.Single(Cisla(Otevrit(New IxleZa.Banka.frmZavazkyPlatit, "FP045-1")).Where(Function(c) c = "FP045-1"))
+    End Sub
+
+    <Fact>
     Public Sub VedouciStrediskaVidiJenSveStredisko()
         ' A user who otherwise sees every centre (set_VsechnaStrediska), but whose role lets him see
         ' the liabilities of his centre only (Vedoucí střediska), does not see another centre's.
