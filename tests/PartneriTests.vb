@@ -666,7 +666,12 @@ Public Class PartneriTests
             Rows(Grd, "ID", B).Single.Selected = True
             Assert.Empty(ErrorBoxes(Sub() ClickTool(Toolbar(Ctl, "UltraToolbarsManager1"), "ToStart")))
             Assert.Equal({B, A}, Order())
-            Assert.Equal(Grd.Rows.Count + 1, CInt(Sql("SELECT JeDodavatel_Priorita FROM SYSTEM_Kontakty WHERE ID=@P0", B)))
+            ' A second supplier moved to the top is saved above the first, not level with it.
+            Grd.Selected.Rows.Clear()
+            Rows(Grd, "ID", A).Single.Selected = True
+            Assert.Empty(ErrorBoxes(Sub() ClickTool(Toolbar(Ctl, "UltraToolbarsManager1"), "ToStart")))
+            Assert.Equal({A, B}, Order())
+            Assert.True(CInt(Sql("SELECT JeDodavatel_Priorita FROM SYSTEM_Kontakty WHERE ID=@P0", A)) > CInt(Sql("SELECT JeDodavatel_Priorita FROM SYSTEM_Kontakty WHERE ID=@P0", B)))
         End Using
     End Sub
 
