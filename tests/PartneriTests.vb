@@ -676,6 +676,18 @@ Public Class PartneriTests
     End Sub
 
     <Fact>
+    Public Sub KopirovatDodavatele_PriceSettingsKeptWhenNoSupplierIsPicked()
+        Dim P = NewPartner("Test 046 Dodavatel C", 1)
+        Sql("UPDATE SYSTEM_Kontakty SET TvorbaCen_Podle=2 WHERE ID=@P0", P)
+        Using F As New FrmKopirovatDodavatele(P)
+            F.Show()
+            Find(Of Ixleza.Controls.IStandardCheckBox)(F, "ChkZpusobVypoctuCen").Checked = True
+            ErrorBoxes(Sub() Find(Of Button)(F, "BtnOK").PerformClick())
+        End Using
+        Assert.Equal(2, CInt(Sql("SELECT TvorbaCen_Podle FROM SYSTEM_Kontakty WHERE ID=@P0", P)))
+    End Sub
+
+    <Fact>
     Public Sub ImportKontakty_FileImportedAsPartnersWithContacts()
         Dim Soubor = System.IO.Path.Combine(System.IO.Path.GetTempPath, "kontakty046-" & Diagnostics.Process.GetCurrentProcess.Id & ".csv")
         ' The second line ends early: its missing cells import as empty, and no contact is made.
