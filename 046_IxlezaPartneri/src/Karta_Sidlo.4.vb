@@ -66,8 +66,9 @@ Partial Public Class Karta_Sidlo
                     Exit Sub
                 End If
 
-                Dim frmCenoveAkce_Dodavatel As New FrmCenoveAkce_Dodavatel(Me.ID)
-                frmCenoveAkce_Dodavatel.ShowDialog()
+                Using frmCenoveAkce_Dodavatel As New FrmCenoveAkce_Dodavatel(Me.ID)
+                    frmCenoveAkce_Dodavatel.ShowDialog()
+                End Using
 
             Case "SetDodavatel"
 
