@@ -349,51 +349,52 @@ Partial Public Class Karta_Sidlo
         ' overwritten only when the dialog returns OK with a valid result.
         If e.Button.Key = "Get" Then
             Try
-                Dim frm As New OvereniKontaktu(Me.TxtDIC_1.Text, CInt(Me.TxtStat.Tag), OvereniKontaktu.TYP_OVERENI.VIES)
-                Dim res As Windows.Forms.DialogResult = frm.ShowDialog()
-                If res = DialogResult.OK = True AndAlso Not IsNothing(frm.OutputVIES) Then
-                    If frm.OutputVIES.isValid = True Then
-                        Me.txtNazev.Text = frm.OutputVIES.Name
-                        Me.TxtUlice.Text = frm.OutputVIES.Ulice
-                        Me.TxtMesto.Text = frm.OutputVIES.Mesto
-                        ' Dashes are removed from the postcode, so "12-345" becomes "12345".
-                        Me.TxtPsc.Text = frm.OutputVIES.PSC.Replace("-", "").Trim
-                        ' The region is looked up from the postcode register only for CZ. Other
-                        ' countries get an empty region.
-                        If frm.OutputVIES.Country.ToUpper = "CZ" Then
-                            Me.TxtKraj.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(Core.NETCore.Ciselniky.Ciselnik.FindItem(3, frm.OutputVIES.PSC, Enums.MetodaHledani.HledatNaciserJako, 1), 5)
-                        Else
-                            Me.TxtKraj.Text = ""
-                        End If
-                        ' District, file number and company ID are cleared rather than kept beside
-                        ' the VIES data.
-                        Me.txtOkres.Text = ""
-                        Me.txtSpisovaZnacka.Text = ""
-                        Me.TxtIco.Text = ""
-                        Me.TxtStat.Tag = frm.OutputVIES.CountryID
-                        Me.TxtStat.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(frm.OutputVIES.CountryID, 1)
-                        ' Both options are set explicitly. Going to non-payer also clears the
-                        ' second VAT number through its CheckedChanged handler.
-                        If frm.OutputVIES.VATNum <> "" Then
-                            Me.OptPlatceDPH_Je.Checked = True
-                            Me.OptPlatceDPH_Neni.Checked = False
-                            Me.TxtDIC_1.Text = frm.OutputVIES.VATNum
-                        Else
-                            Me.OptPlatceDPH_Je.Checked = False
-                            Me.OptPlatceDPH_Neni.Checked = True
-                            Me.TxtDIC_1.Text = ""
-                        End If
-                        'naplnim i bankovni ucty
-                        If frm.AktualizaceBanka = True Then
-                            If frm.OutputVIES.overeniPlatceStatus = True Then
-                                If Not IsNothing(frm.OutputVIES.BankUcty) Then
-                                    Me.AktualizaceBanka(Me.ID, frm.OutputVIES.BankUcty)
-                                End If
+                Using frm As New OvereniKontaktu(Me.TxtDIC_1.Text, CInt(Me.TxtStat.Tag), OvereniKontaktu.TYP_OVERENI.VIES)
+                    Dim res As Windows.Forms.DialogResult = frm.ShowDialog()
+                    If res = DialogResult.OK = True AndAlso Not IsNothing(frm.OutputVIES) Then
+                        If frm.OutputVIES.isValid = True Then
+                            Me.txtNazev.Text = frm.OutputVIES.Name
+                            Me.TxtUlice.Text = frm.OutputVIES.Ulice
+                            Me.TxtMesto.Text = frm.OutputVIES.Mesto
+                            ' Dashes are removed from the postcode, so "12-345" becomes "12345".
+                            Me.TxtPsc.Text = frm.OutputVIES.PSC.Replace("-", "").Trim
+                            ' The region is looked up from the postcode register only for CZ. Other
+                            ' countries get an empty region.
+                            If frm.OutputVIES.Country.ToUpper = "CZ" Then
+                                Me.TxtKraj.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(Core.NETCore.Ciselniky.Ciselnik.FindItem(3, frm.OutputVIES.PSC, Enums.MetodaHledani.HledatNaciserJako, 1), 5)
+                            Else
+                                Me.TxtKraj.Text = ""
+                            End If
+                            ' District, file number and company ID are cleared rather than kept beside
+                            ' the VIES data.
+                            Me.txtOkres.Text = ""
+                            Me.txtSpisovaZnacka.Text = ""
+                            Me.TxtIco.Text = ""
+                            Me.TxtStat.Tag = frm.OutputVIES.CountryID
+                            Me.TxtStat.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(frm.OutputVIES.CountryID, 1)
+                            ' Both options are set explicitly. Going to non-payer also clears the
+                            ' second VAT number through its CheckedChanged handler.
+                            If frm.OutputVIES.VATNum <> "" Then
+                                Me.OptPlatceDPH_Je.Checked = True
+                                Me.OptPlatceDPH_Neni.Checked = False
+                                Me.TxtDIC_1.Text = frm.OutputVIES.VATNum
+                            Else
+                                Me.OptPlatceDPH_Je.Checked = False
+                                Me.OptPlatceDPH_Neni.Checked = True
+                                Me.TxtDIC_1.Text = ""
+                            End If
+                            'naplnim i bankovni ucty
+                            If frm.AktualizaceBanka = True Then
+                                If frm.OutputVIES.overeniPlatceStatus = True Then
+                                    If Not IsNothing(frm.OutputVIES.BankUcty) Then
+                                        Me.AktualizaceBanka(Me.ID, frm.OutputVIES.BankUcty)
+                                    End If
 
+                                End If
                             End If
                         End If
                     End If
-                End If
+                End Using
             Catch ex As Exception
                 Core.NETCore.UserInterface.MainForm.GetNew().RaiseProgress()
                 Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
