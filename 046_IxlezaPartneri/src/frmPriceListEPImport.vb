@@ -92,6 +92,12 @@ Public Class frmPriceListEPImport
             Return False
         End If
 
+        If Val(cboDodavatelCena.SelectedItem.DataValue & "") = -1 Then
+            Ixleza.Controls.UI.MsgboxTranslated("Zvolte nákupní cenu", MsgBoxStyle.Exclamation, Nothing, "")
+            cboDodavatelCena.Focus()
+            Return False
+        End If
+
         Return True
 
 
@@ -248,10 +254,15 @@ NoImport:
             BtnStart.Enabled = False
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         Finally
             ' Runs on every exit, including when an exception skips the NoImport block, so this
             ' clean-up call is reached even when IDHIST's own clean-up never ran.
             Import.DifferencialDatabase.ClearDifferentialDatabase(-1)
+            CtlDataSource1.Close()
         End Try
     End Sub
     Private Sub SetProgress()
