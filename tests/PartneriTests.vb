@@ -714,4 +714,22 @@ Public Class PartneriTests
             System.IO.File.Delete(Soubor)
         End Try
     End Sub
+
+    ''' <summary>A supplier's price-list import (ImportCenik) started with no purchase-price column asks for it and stays usable.</summary>
+    <Fact>
+    Public Sub ImportCenik_NoPurchasePriceColumnIsAskedForAndTheDialogStaysUsable()
+        Dim Soubor = System.IO.Path.Combine(System.IO.Path.GetTempPath, "cenik046-" & Diagnostics.Process.GetCurrentProcess.Id & ".csv")
+        System.IO.File.WriteAllText(Soubor, "Kod;Cena" & vbCrLf & "T046A;10" & vbCrLf, Text.Encoding.UTF8)
+        Try
+            Using F As New ImportCenik(NewPartner("Test 046 Cenik", 1))
+                F.Show()
+                Find(Of Core.ctlDataSource)(F, "CtlDataSource1").SelectDataFile(Soubor, , Core.ctlDataSource.ImportType.Others)
+                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "cboObjednaciKod").SelectedIndex = 1
+                Assert.Equal({"Zvolte nákupní cenu"}, Okna(Sub() Find(Of Button)(F, "BtnStart").PerformClick(), Sub(d) d.Close()))
+                Assert.True(Find(Of Button)(F, "btnCancel").Enabled)
+            End Using
+        Finally
+            System.IO.File.Delete(Soubor)
+        End Try
+    End Sub
 End Class
