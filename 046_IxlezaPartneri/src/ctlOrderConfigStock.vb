@@ -641,7 +641,7 @@ Public Class ctlOrderConfigStock
             IToolbar1.Tools("Dolu").SharedProps.Enabled = False
         ElseIf grd.Selected.Rows(0).Cells("Poradi").Value = 1 Then
             IToolbar1.Tools("Nahoru").SharedProps.Enabled = False
-            IToolbar1.Tools("Dolu").SharedProps.Enabled = True
+            IToolbar1.Tools("Dolu").SharedProps.Enabled = grd.Rows.Count > 1
         ElseIf grd.Selected.Rows(0).Cells("Poradi").Value = grd.Rows.Count Then
             IToolbar1.Tools("Nahoru").SharedProps.Enabled = True
             IToolbar1.Tools("Dolu").SharedProps.Enabled = False
