@@ -46,6 +46,7 @@ Public Class PartneriTests
             Value("DELETE FROM " & t & Ours)
         Next
         Value("DELETE FROM a_Ciselnik WHERE Val_1 LIKE N'Test 046%'")
+        Value("DELETE FROM SYSTEM_KONTAKTY_Slozky WHERE Nazev LIKE N'Test 046%'")
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi='T046C'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%' OR ID_Centraly IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%')")
         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Assembly Is GetType(frmPartneri).Assembly).ToList
@@ -649,6 +650,24 @@ Public Class PartneriTests
             Assert.Equal("Test 046 Schůzka (nabídka)", R.Cells("Predmet").Value)
             Assert.Equal("Schůzka v Brně", R.Cells("Popis").Value)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The partner list's CRM folders (Synaptic_Kontakty_Slozky) offer a folder for delete, but not the
+    ''' root "Aktivní karty" that a load selects: its delete would take every top-level folder along.
+    ''' </summary>
+    <Fact>
+    Public Sub CRM_FolderOfferedForDeleteButNotTheRoot()
+        Dim S = CInt(Sql("INSERT INTO SYSTEM_KONTAKTY_Slozky (ID_Parent, Nazev) VALUES (-1, N'Test 046 Složka'); SELECT SCOPE_IDENTITY()"))
+        MainWindow.RunModule("KONTAKTY_SEZNAM_ALL")
+        Dim Ctl = Find(Of Synaptic_Kontakty_Slozky)(Application.OpenForms.OfType(Of frmPartneri).Last, "Synaptic_Kontakty_Slozky1")
+        Dim Bar = Toolbar(Ctl, "UltraToolbarsManager1")
+        ClickTool(Bar, "Aktualizovat")
+        Dim Tree = Find(Of Infragistics.Win.UltraWinTree.UltraTree)(Ctl, "UltraTree1")
+        Tree.GetNodeByKey(CStr(S)).Selected = True
+        Assert.True(Bar.Tools("Odstranit").SharedProps.Enabled)
+        Tree.GetNodeByKey("-1").Selected = True
+        Assert.False(Bar.Tools("Odstranit").SharedProps.Enabled)
     End Sub
 
     <Fact>
