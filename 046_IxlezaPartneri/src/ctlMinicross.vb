@@ -513,6 +513,7 @@ Public Class ctlMinicross
       End Select
 
     Catch ex As Exception
+      Call Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
     End Try
   End Sub
 
