@@ -278,7 +278,9 @@ Public Class ctlLicenceSetList
                 UIPublic.AddEvent(Core.NETCore.Events.Enums.Events.Licence_Delete)
             End If
 
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Nacist()
         End Try
 
     End Sub
