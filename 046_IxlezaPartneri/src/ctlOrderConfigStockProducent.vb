@@ -522,6 +522,7 @@ Public Class ctlOrderConfigStockProducent
     ''' </summary>
     Public Sub SaveOrderConfigForm()
         Dim oCmd As New SqlClient.SqlCommand With {.Connection = Database.Connection}
+        Dim oTran As SqlClient.SqlTransaction = Nothing
 
         Try
 
@@ -543,12 +544,10 @@ Public Class ctlOrderConfigStockProducent
             Dim OrderMinute As Integer
             Dim Poradi As Integer
 
-            ' The delete and each insert run as separate commands on the same connection. If one
-            ' fails, the loop stops, the error goes to HandleErr, and the caller gets no
-            ' exception. Rows deleted or inserted up to that point stay as they are.
+            ' The delete and the inserts run as one batch in one transaction. If it fails, it is
+            ' rolled back, the error goes to HandleErr, and the caller gets no exception.
             oCmd.CommandText = "DELETE	" & _
-                            "SYSTEM_Kontakty_SettingsOrder  WHERE IDOrderType=" & 6 & " AND IDPartner=" & iIDPartner & "  "
-            oCmd.ExecuteNonQuery()
+                            "SYSTEM_Kontakty_SettingsOrder  WHERE IDOrderType=" & 6 & " AND IDPartner=" & iIDPartner & "; "
 
             For Each dRow As UltraGridRow In grd.Rows
                 ' Appending "" turns an empty or null cell into text, so Val gives 0 instead of
@@ -570,7 +569,7 @@ Public Class ctlOrderConfigStockProducent
                 ' A flag is written as 1 only when Val of its cell text is exactly 1. Any other
                 ' value is written as 0. All values here are Integer variables or the IIf results,
                 ' which are 1 or 0.
-                oCmd.CommandText = "INSERT INTO SYSTEM_Kontakty_SettingsOrder " & _
+                oCmd.CommandText &= "INSERT INTO SYSTEM_Kontakty_SettingsOrder " & _
                                 " " & _
                                 "				(" & _
                                 "				IDOrderType, " & _
@@ -614,11 +613,15 @@ Public Class ctlOrderConfigStockProducent
                                 "				" & OrderMinute & ", " & _
                                 "				" & IIf(Val(dRow.Cells("Pouzit").Value & "") = 1, 1, 0) & ", " & _
                                 "				" & IIf(Val(dRow.Cells("EnableQtyAlternative").Value & "") = 1, 1, 0) & ", " & _
-                                "				" & IIf(Val(dRow.Cells("EnableTimeAlternative").Value & "") = 1, 1, 0) & " " & _
+                                "				" & IIf(Val(dRow.Cells("EnableTimeAlternative").Value & "") = 1, 1, 0) & "; " & _
                                 ""
-                oCmd.ExecuteNonQuery()
             Next
+            oTran = oCmd.Connection.BeginTransaction()
+            oCmd.Transaction = oTran
+            oCmd.ExecuteNonQuery()
+            oTran.Commit()
         Catch ex As Exception
+            If oTran IsNot Nothing AndAlso oTran.Connection IsNot Nothing Then oTran.Rollback()
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             Database.Close(oCmd)
