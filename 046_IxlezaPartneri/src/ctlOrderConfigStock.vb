@@ -501,12 +501,12 @@ Public Class ctlOrderConfigStock
     ''' <summary>
     ''' Writes partner-level settings first, then deletes every stored row for this partner and
     ''' order type, then inserts one row per warehouse in the grid. Every listed warehouse gets a
-    ''' row, including those with Pouzit unchecked. If a step throws, the remaining steps are
-    ''' skipped and the exception goes to ErrorHandler. Rows deleted before the failure are not
-    ''' restored here.
+    ''' row, including those with Pouzit unchecked. The delete and the inserts run as one batch
+    ''' in one transaction; if it throws, it is rolled back and the exception goes to ErrorHandler.
     ''' </summary>
     Public Sub SaveOrderConfigForm()
         Dim sqlCommand1 As New SqlCommand
+        Dim sqlTran As SqlTransaction = Nothing
         sqlCommand1.Connection = Connection
 
         Try
@@ -519,8 +519,7 @@ Public Class ctlOrderConfigStock
             ' Deleting and re-inserting avoids matching existing rows by IDSklad. The grid already
             ' holds every active level-1 warehouse, so the whole set is rewritten.
             sqlCommand1.CommandText = "DELETE	SYSTEM_Kontakty_SettingsOrder " &
-                                      " WHERE IDOrderType=" & Core.NETCore.Enums.OrderTypes.STOCK_CUSTOM & " AND IDPartner=" & iIDPartner & "  "
-            sqlCommand1.ExecuteNonQuery()
+                                      " WHERE IDOrderType=" & Core.NETCore.Enums.OrderTypes.STOCK_CUSTOM & " AND IDPartner=" & iIDPartner & "; "
 
             Dim ugr As UltraGridRow
             For Each ugr In grd.Rows
@@ -541,7 +540,7 @@ Public Class ctlOrderConfigStock
                 Dim iOrderMinute As Integer = Val(ugr.Cells("OrderMinute").Value & "")
                 ' A flag is written as 1 only when its cell value is exactly 1; anything else,
                 ' including empty, is written as 0.
-                sqlCommand1.CommandText = "INSERT INTO SYSTEM_Kontakty_SettingsOrder  " &
+                sqlCommand1.CommandText &= "INSERT INTO SYSTEM_Kontakty_SettingsOrder  " &
                                                                 "				(" &
                                                                 "				IDOrderType, " &
                                                                 "				IDPartner, " &
@@ -584,11 +583,15 @@ Public Class ctlOrderConfigStock
                                                                 "				" & iOrderMinute & ", " &
                                                                 "				" & IIf(Val(ugr.Cells("Pouzit").Value & "") = 1, 1, 0) & ", " &
                                                                 "				" & IIf(Val(ugr.Cells("EnableQtyAlternative").Value & "") = 1, 1, 0) & ", " &
-                                                                "				" & IIf(Val(ugr.Cells("EnableTimeAlternative").Value & "") = 1, 1, 0) & " "
-                sqlCommand1.ExecuteNonQuery()
+                                                                "				" & IIf(Val(ugr.Cells("EnableTimeAlternative").Value & "") = 1, 1, 0) & "; "
             Next
+            sqlTran = sqlCommand1.Connection.BeginTransaction()
+            sqlCommand1.Transaction = sqlTran
+            sqlCommand1.ExecuteNonQuery()
+            sqlTran.Commit()
 
         Catch ex As Exception
+            If sqlTran IsNot Nothing AndAlso sqlTran.Connection IsNot Nothing Then sqlTran.Rollback()
             ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         Finally
             Close(sqlCommand1)
