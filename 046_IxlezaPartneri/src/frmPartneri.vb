@@ -534,6 +534,8 @@ Public Class frmPartneri
                     IToolbar1.Tools("GroupSetting2").SharedProps.Enabled = True
                     IToolbar1.Tools("Informace").SharedProps.Enabled = True
                     IToolbar1.Tools("SendMail").SharedProps.Enabled = True
+                    IToolbar1.Tools("SetPriceArea").SharedProps.Enabled = True
+                    IToolbar1.Tools("SetPriceList").SharedProps.Enabled = True
 
                 Else
                     ' For a branch, only open, owner and order group stay available. Delete,
@@ -578,7 +580,7 @@ Public Class frmPartneri
             ' One confirmation covers all selected rows. Each refusal is reported per row, and the
             ' list is reloaded after the loop whatever the outcomes.
             If MsgboxTranslated(Translator.LocalizedString(524), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
-                Dim rowEnum As Infragistics.Win.UltraWinGrid.RowEnumerator = Grd.Selected.Rows.GetEnumerator()
+                Dim rowEnum As IEnumerator = Grd.Selected.Rows.All.GetEnumerator()
                 Dim wc As Infragistics.Win.UltraWinGrid.UltraGridRow
 
                 Do While (rowEnum.MoveNext())
@@ -586,7 +588,7 @@ Public Class frmPartneri
                     Select Case Partner.Delete(wc.Cells("ID").Value, False)
                         Case Partner.DeleteResponse.Deleted
 
-                            Grd.Selected.Rows(0).Delete(False)
+                            wc.Delete(False)
                         Case Partner.DeleteResponse.NotDeleted
                             MsgboxTranslated(TSaver.TranslateObject(System.Reflection.MethodBase.GetCurrentMethod.Name, "_Error", "Při odstranění záznamu došlo k chybě."), MsgBoxStyle.Information, Nothing, "")
                         Case Partner.DeleteResponse.NoApproved
@@ -832,6 +834,10 @@ Public Class frmPartneri
 
                 Case "DodatecneSlevy"
                     If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(476) Then Exit Sub
+                    If Grd.Selected.Rows.Count = 0 Then
+                        MsgboxTranslated("Není vybrán zákazník.", MsgBoxStyle.Information, Nothing, "")
+                        Exit Sub
+                    End If
 
                     Dim frm As New frmPrehledSlev(CInt(Grd.Selected.Rows(0).Cells("ID").Value))
                     Core.NETCore.UserInterface.FormManager.Show(frm, Me)
@@ -850,10 +856,10 @@ Public Class frmPartneri
 
                 Case "CenAkce_Odber"
 
-                    ' Whatever way the dialog closes, the action ID and state it then holds are
+                    ' When the dialog closes with a pick (OK), the action ID and state it holds are
                     ' written for every selected row.
                     Dim x1 As New FrmCenoveAkce_Odberatel(-1)
-                    x1.ShowDialog()
+                    If x1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 
                     Dim ID_Akce = x1.CenoveAkce_Odberatel1.iIDAkce
                     For i = 0 To Grd.Selected.Rows.Count - 1
