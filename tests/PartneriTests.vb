@@ -359,6 +359,26 @@ Public Class PartneriTests
     End Sub
 
     ''' <summary>
+    ''' The supplier settings' price trend (tab StatsPrices) of a supplier with no archived purchase
+    ''' prices yet opens with no error box.
+    ''' </summary>
+    <Fact>
+    Public Sub KartaPartnera_PriceTrendOfASupplierWithoutArchivedPricesShowsNoError()
+        Dim Karta = KartaZeSeznamu(NewPartner("Test 046 Vývoj cen", 1))
+        Dim Trend As Action(Of Form) = Sub(f)
+                                           Dim Taby = Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(f, "tbDefault")
+                                           Taby.SelectedTab = Taby.Tabs("StatsPrices")
+                                           f.Close()
+                                       End Sub
+        Assert.Empty(Okna(Sub()
+                              ClickTool(Toolbar(Karta, "UltraToolbarsManager1"), "SetDodavatel")
+                              Dim Okno = Application.OpenForms.OfType(Of FrmNastaveniDodavatele).LastOrDefault(Function(x) Not x.Modal)
+                              If Okno IsNot Nothing Then Trend(Okno)
+                          End Sub,
+                          Sub(d) If TypeOf d Is FrmNastaveniDodavatele Then Trend(d)))
+    End Sub
+
+    ''' <summary>
     ''' The card's buttons for invoicing (btnFakturace), EDI (btnEDI) and prices (btnCeny) open with no
     ''' error box, and what was set and saved in each is shown again: the individual due period, the
     ''' use of EDI, and the price level (the base level of a new partner selected first).
