@@ -48,7 +48,7 @@ Public Class frmEDIConfig
 
             If DC.Read() Then
 
-                chkUseEDI.Checked = DC("UseWEB2_EDI")
+                chkUseEDI.Checked = Not IsDBNull(DC("UseWEB2_EDI")) AndAlso CBool(DC("UseWEB2_EDI"))
                 ' Appending "" turns a DBNull URL into an empty string before trimming.
                 txtWEB2Url.Text = LTrim(RTrim(DC("WEB2_URL") & ""))
 
@@ -120,6 +120,11 @@ Public Class frmEDIConfig
 
     End Sub
 
+    Private Function SelectedEdiWSType() As Integer
+        If cboEdiWSType.SelectedItem Is Nothing Then Return 0
+        Return CInt(cboEdiWSType.SelectedItem.DataValue)
+    End Function
+
     Private Sub NButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEDIConfig.Click
         Dim objTemp = New Ixleza.Partneri.frmEDILogins(iIDPartner)
         If objTemp.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -132,7 +137,7 @@ Public Class frmEDIConfig
 
         ' These case values must agree with the ones in SetButtonLayout and
         ' frmEDIConfig_OnSaveForm. Type 1 has no online configuration and shows the message.
-        Select Case CInt(cboEdiWSType.SelectedItem.DataValue)
+        Select Case SelectedEdiWSType()
             Case 2 'aci
                 Core.NETCore.Partneri.Dodavatel.OnLine.UI.ShowConfig(Core.NETCore.Partneri.Dodavatel.OnLine.Suppliers.aci, iIDPartner, -1)
 
@@ -172,7 +177,7 @@ Public Class frmEDIConfig
         If chkUseEDI.Checked Then
             cboEdiWSType.Enabled = True
 
-            Select Case CInt(cboEdiWSType.SelectedItem.DataValue)
+            Select Case SelectedEdiWSType()
                 Case 2 'aci
                     btnEDIConfigOther.Enabled = True
                 Case 5
@@ -230,9 +235,9 @@ Public Class frmEDIConfig
 
         If Trim(txtWEB2Url.Text).Length > 0 Then
             If Not txtWEB2Url.Text.ToLower.StartsWith("http://") And Not txtWEB2Url.Text.ToLower.StartsWith("https://") Then
-                sWebServiceURL = "http://" & txtWEB2Url.Text.ToLower
+                sWebServiceURL = "http://" & txtWEB2Url.Text
             Else
-                sWebServiceURL = txtWEB2Url.Text.ToLower
+                sWebServiceURL = txtWEB2Url.Text
             End If
 
         Else
@@ -260,7 +265,7 @@ Public Class frmEDIConfig
 
         ' For types other than 1, the block at 970 runs later and replaces these values with the
         ' ones from the online controls. For type 1, OnlineWSType stays -1.
-        Select Case CInt(cboEdiWSType.SelectedItem.DataValue)
+        Select Case SelectedEdiWSType()
             Case 2 'aci
                 Core.NETCore.Partneri.Dodavatel.Dodavatel.OnlineWS(iIDPartner) = True
                 Core.NETCore.Partneri.Dodavatel.Dodavatel.OnlineWSType(iIDPartner) = Core.NETCore.Partneri.Dodavatel.OnLine.Suppliers.aci
@@ -273,10 +278,10 @@ Public Class frmEDIConfig
                 Core.NETCore.Partneri.Dodavatel.Dodavatel.OnlineWSType(iIDPartner) = -1
         End Select
 
-        Core.NETCore.Partneri.Dodavatel.Dodavatel.EDISupplierWSType(iIDPartner) = cboEdiWSType.SelectedItem.DataValue
+        If cboEdiWSType.SelectedItem IsNot Nothing Then Core.NETCore.Partneri.Dodavatel.Dodavatel.EDISupplierWSType(iIDPartner) = cboEdiWSType.SelectedItem.DataValue
         Core.NETCore.Partneri.Dodavatel.Dodavatel.EDIPercentCharge(iIDPartner) = nmNavyseniProcenta.Value
         Core.NETCore.Partneri.Dodavatel.Dodavatel.EDISendCustomInfo(iIDPartner) = chkOdeslaPodrobneInfo.Checked
-        If CInt(cboEdiWSType.SelectedItem.DataValue) <> 1 Then
+        If SelectedEdiWSType() <> 1 Then
             Core.NETCore.Partneri.Dodavatel.Dodavatel.OnlineWS(iIDPartner) = chkOnlineWS.Checked
             Core.NETCore.Partneri.Dodavatel.Dodavatel.OnlineWSType(iIDPartner) = cboWsType.SelectedItem.DataValue
             Core.NETCore.Partneri.Dodavatel.Dodavatel.OnlineWSUpdateOFFLine(iIDPartner) = chkUpdateOffLineStates.Checked
