@@ -157,7 +157,7 @@ Public Class frmEDITask
                                     "			" & _
                                     "			EDI_AutoReinvoice=" & IIf(chkAutoReinvoice.Checked, 1, 0) & ", " & _
                                     "			EDI_AutoReinvoiceIDCustomer=" & iIDCustomer & ", " & _
-                                    "			EDI_AutoReinvoiceIDCustomerBranch=" & cboAutoReinvoiceBranch.SelectedItem.DataValue & ", " & _
+                                    "			EDI_AutoReinvoiceIDCustomerBranch=" & If(cboAutoReinvoiceBranch.SelectedItem Is Nothing, -1, cboAutoReinvoiceBranch.SelectedItem.DataValue) & ", " & _
                                     "			EDI_AutoReinvoiceCurrencyOption=" & IIf(optReinvoiceCurrencyByDelivery.Checked, 0, 1) & " " & _
                                     "			" & _
                                     "WHERE		ID=" & iID
