@@ -253,7 +253,7 @@ Public Class frmExportCenik
                         For Each it As Core.NETCore.Partneri.Dodavatel.PriceListItem In SortedItem.Values
                             ' Only items with a positive selling price are written. The rest are
                             ' dropped from the file without any notice.
-                            If it.Cena.CenaProdejni > 0 And it.Cena.RabatCelkem >= 0 Then
+                            If it.Cena.CenaProdejni > 0 And it.Cena.RabatCelkem > 0 Then
                                 SW.WriteLine(it.ComaDelimitedString)
                             End If
                         Next
