@@ -269,7 +269,7 @@ Public Class frmExportEshopCenik
             ' combo sklad
             strName = Me.cboSklad.Name.ToString
             xmlAttribute = xmlConfig.CreateAttribute(strName)
-            ' With no warehouse selected this throws, the empty Catch drops it, and nothing is
+            ' With no warehouse selected this throws, the error is reported, and nothing is
             ' saved.
             xmlAttribute.Value = Me.cboSklad.SelectedItem.DataValue
             xmlCurrent.Attributes.Append(xmlAttribute)
@@ -310,7 +310,7 @@ Public Class frmExportEshopCenik
             Core.NETCore.Partneri.Partner.PriceListXMLExportXMLConfig(iIDPartner) = xmlConfig.InnerXml
 
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
         End Try
     End Sub
 End Class
