@@ -30,10 +30,12 @@ Public Class frmKredit
             ' tolerance 1.
             If aReader.Read Then
                 ' Set before TxtKreditPo, because its ValueChanged handler lowers
-                ' TxtKreditPo.Maximum. A stored after-due value above this one then throws, and
-                ' the tolerance is not loaded.
+                ' TxtKreditPo.Maximum. A stored after-due value above this one is capped to that
+                ' maximum.
                 TxtKreditPred.Value = NETCore.Database.cSysnum(aReader("KreditPredSplatnosti") & "")
-                TxtKreditPo.Value = NETCore.Database.cSysnum(aReader("KreditPoSplatnosti") & "")
+                Dim dKreditPo = NETCore.Database.cSysnum(aReader("KreditPoSplatnosti") & "")
+                If dKreditPo > TxtKreditPo.Maximum Then dKreditPo = TxtKreditPo.Maximum
+                TxtKreditPo.Value = dKreditPo
                 ' Appending "" turns a NULL into an empty string, which Val reads as 0.
                 nmToleranceDny.Value = Val(aReader("KreditTolerancePo") & "")
             End If
