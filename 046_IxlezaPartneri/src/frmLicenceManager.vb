@@ -362,8 +362,10 @@ Public Class frmLicenceManager
             'log
             Core.NETCore.Events.UI.UIPublic.AddEvent(Core.NETCore.Events.Enums.Events.Licence_odebrana)
 
-        Catch
+        Catch ex As Exception
             'chyba pri vymazani polozky
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
+            Me.Nacist()
         End Try
 
 
