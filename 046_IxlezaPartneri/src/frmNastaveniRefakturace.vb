@@ -36,16 +36,15 @@ Public Class frmNastaveniRefakturace
     ''' <remarks></remarks>
     Private Sub LoadSuppliers()
 
-        Me.lstDodavatele.BeginUpdate()
-        Me.lstDodavatele.Items.Clear()
-        Me.lstDodavatele.ViewSettingsDetails.ImageSize = Size.Empty
-
-
         Dim iSelectedIndex As Integer = -1
 
         If Me.lstDodavatele.SelectedItems.Count = 1 Then
             iSelectedIndex = Me.lstDodavatele.SelectedItems(0).Index
         End If
+
+        Me.lstDodavatele.BeginUpdate()
+        Me.lstDodavatele.Items.Clear()
+        Me.lstDodavatele.ViewSettingsDetails.ImageSize = Size.Empty
 
 
         Dim cmd As SqlClient.SqlCommand = New SqlClient.SqlCommand
@@ -108,7 +107,7 @@ Public Class frmNastaveniRefakturace
 
             End While
 
-            If iSelectedIndex > 0 AndAlso iSelectedIndex <= Me.lstDodavatele.Items.Count Then
+            If iSelectedIndex >= 0 AndAlso iSelectedIndex < Me.lstDodavatele.Items.Count Then
                 Me.lstDodavatele.SelectedItems.Clear()
 
                 If Me.lstDodavatele.SelectedItems.Count = 0 Then
