@@ -165,9 +165,12 @@ Public Class frmPrehledSlev
             Dim dt As New DataTable
             ' The whole result is copied into the DataTable, so the grid keeps its data after the
             ' command is closed.
-            dt.Load(cmd.ExecuteReader)
-            Grd.DataSource = dt
-            Core.NETCore.Database.Close(cmd)
+            Try
+                dt.Load(cmd.ExecuteReader)
+                Grd.DataSource = dt
+            Finally
+                Core.NETCore.Database.Close(cmd)
+            End Try
 
             ' Set after binding because Bands(0) here is the band built from the loaded table.
             ' Filtering uses the column headers, which the designer hides and Grd_InitializeLayout
