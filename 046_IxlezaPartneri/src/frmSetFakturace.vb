@@ -333,7 +333,7 @@ Public Class frmSetFakturace
 
             ' The list is rebuilt after the dialog so that groups changed there appear. The
             ' current value is passed back so the selection is kept.
-            NETCore.Partneri.UI.ListOfBonita(cboBonita, cboBonita.SelectedItem.DataValue)
+            NETCore.Partneri.UI.ListOfBonita(cboBonita, If(cboBonita.SelectedItem Is Nothing, 0, cboBonita.SelectedItem.DataValue))
         End If
     End Sub
 
