@@ -46,8 +46,6 @@ Partial Public Class frmSlevy
         Dim sqlComm As New SqlCommand
         Dim sqlRead As SqlDataReader = Nothing
         Try
-            'Is loaded
-            ndtop.Tag = 1
             ' LEFT JOINs keep assortments that have no price or discount rows. Base discount falls
             ' back to the price level's global discount, then to 0.0. Level is 0 when the
             ' assortment has no base price row of its own.
@@ -77,7 +75,7 @@ Partial Public Class frmSlevy
                 "                               ON SKLAD_CIS_Sortimenty.ID = MarzeZaklad.ID_Skupina " & _
              "               LEFT JOIN " & _
              "               (SELECT Marze_Procenta_Min , ID_Skupina FROM SYSTEM_Kontakty_Ceny WHERE ID_Kontakt=@IDDodavatel AND ID_Hladina=@IDHladinaRef AND isnull(ID_Area,-1)=@IDArea AND  ID_Skupina_Typ=" & Produkty.Enums.UrovenSkladu.Sortiment & ") MarzeZakladRef " & _
-             "               ON SKLAD_CIS_ProduktoveSkupiny.ID = MarzeZakladRef.ID_Skupina " & _
+             "               ON SKLAD_CIS_Sortimenty.ID = MarzeZakladRef.ID_Skupina " & _
             "                               LEFT JOIN " & _
             "                               (SELECT Rabat_Procenta, Marze_Procenta,Marze_Procenta_Min, Rabat_Procenta_Min,Rabat_Eshop,  ID_Skupina,ValidTo, EndPriceCharge FROM SYSTEM_Kontakty_Slevy WHERE ID_Zakaznik=@IDPartner AND ID_Dodavatel=@IDDodavatel  AND ID_Hladina=@IDHladina AND ID_Skupina_Typ=" & Produkty.Enums.UrovenSkladu.Sortiment & ") MarzeNavic " & _
                 "                               ON SKLAD_CIS_Sortimenty.ID = MarzeNavic.ID_Skupina " & _
@@ -179,6 +177,8 @@ Partial Public Class frmSlevy
 
                 End If
             Loop
+            'Is loaded
+            ndtop.Tag = 1
         Catch ex As Exception
             HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         Finally
