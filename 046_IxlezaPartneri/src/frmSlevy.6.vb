@@ -55,6 +55,7 @@ Partial Public Class frmSlevy
             SaveAll()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Throw
         Finally
             Core.NETCore.Database.Close(comm)
         End Try
@@ -62,10 +63,13 @@ Partial Public Class frmSlevy
     End Sub
 
     Private Sub frmCenyOdberatele_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Saving happens only on OK. A save error is reported but does not cancel the close,
-        ' because e.Cancel is never set.
+        ' Saving happens only on OK. A save error cancels the close, so the form stays open.
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
-            Ulozit()
+            Try
+                Ulozit()
+            Catch ex As Exception
+                e.Cancel = True
+            End Try
         End If
     End Sub
 
@@ -127,8 +131,13 @@ Partial Public Class frmSlevy
                                              & "       ID_Skupina_Typ=" & IDSkupinaTyp, Core.NETCore.Database.Connection)
         comm.Parameters.AddWithValue("@IDHladina", CboCenovaSkupina.SelectedItem.DataValue)
 
-        comm.ExecuteNonQuery()
-        Core.NETCore.Database.Close(comm)
+        Try
+            comm.ExecuteNonQuery()
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            Core.NETCore.Database.Close(comm)
+        End Try
     End Sub
 
     ''' <summary>
@@ -143,8 +152,13 @@ Partial Public Class frmSlevy
                                              & "       ", Core.NETCore.Database.Connection)
         comm.Parameters.AddWithValue("@IDHladina", CboCenovaSkupina.SelectedItem.DataValue)
 
-        comm.ExecuteNonQuery()
-        Core.NETCore.Database.Close(comm)
+        Try
+            comm.ExecuteNonQuery()
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            Core.NETCore.Database.Close(comm)
+        End Try
     End Sub
 
     ''' <summary>
@@ -207,6 +221,7 @@ Partial Public Class frmSlevy
     Private Sub DescButtonVertical1_OnButtonclick() Handles DescButtonVertical1.OnButtonclick
         Dim f As New frmNastaveniRefakturace(Me.iIDPartner)
         f.ShowDialog(Me)
+        f.Dispose()
     End Sub
 
     Private Sub chkPevnyKurz_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkPevnyKurz.CheckedChanged
