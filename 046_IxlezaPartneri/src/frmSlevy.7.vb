@@ -20,6 +20,8 @@ Partial Public Class frmSlevy
         ''' </summary>
         Public Sub FinishLog()
             IDNew = GetItemID()
+            ' 0 means the lookup itself failed (already reported), so no history row is written.
+            If IDNew = 0 Then Exit Sub
             Dim cmdT As New SqlClient.SqlCommand
             Dim rT As SqlClient.SqlDataReader = Nothing
             cmdT.Connection = Core.NETCore.Database.Connection
@@ -165,9 +167,9 @@ Partial Public Class frmSlevy
 
             Catch ex As Exception
                 Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
-                ' A failed lookup also returns -1, so with an existing original this is logged as
-                ' a deletion.
-                off = -1
+                ' A failed lookup returns 0, which FinishLog takes as "state unknown" and logs
+                ' nothing.
+                off = 0
             Finally
                 Core.NETCore.Database.Close(cmdT)
             End Try
