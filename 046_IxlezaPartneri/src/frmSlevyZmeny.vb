@@ -75,7 +75,7 @@ Public Class frmSlevyZmeny
                          "										LEFT JOIN " & _
                          "					SKLAD_CIS_Sortimenty L3_Sortiment with (nolock)  ON L3_Sortiment.ID = GLOBAL_CHL_SYSTEM_Kontakty_Slevy.ID_Skupina " & _
                          "					LEFT JOIN " & _
-                         "					SKLAD_CIS_ProduktoveSkupiny L3_Podskupina with (nolock)  ON L3_Podskupina.ID = L3_Sortiment.ID " & _
+                         "					SKLAD_CIS_ProduktoveSkupiny L3_Podskupina with (nolock)  ON L3_Podskupina.ID = L3_Sortiment.ID_Skupina " & _
                          "					LEFT JOIN " & _
                          "					SKLAD_CIS_ProduktoveSkupiny L3_Skupina with (nolock)  ON L3_Skupina .ID = L3_Podskupina.ID_Parent " & _
                          "										LEFT JOIN " & _
