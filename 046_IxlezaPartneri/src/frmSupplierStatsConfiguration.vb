@@ -59,14 +59,14 @@ Public Class frmSupplierStatsConfiguration
             myReader = myCommand.ExecuteReader
 
             While myReader.Read
-                Dim sendItem As New Infragistics.Win.UltraWinListView.UltraListViewItem(CStr(myReader("Vyrobce")))
+                Dim sendItem As New Infragistics.Win.UltraWinListView.UltraListViewItem(myReader("Vyrobce") & "")
                 Me.lstFilterBrands.Items.Add(sendItem)
                 sendItem.Value = myReader("Vyrobce")
                 sendItem.SubItems.Item("Pocet").Value = Val(myReader("Pocet") & "")
 
                 ' Names must match exactly. A saved brand that the query no longer returns cannot
                 ' be checked, so it is dropped on the next save.
-                If selectedBrands.Contains(CStr(myReader("Vyrobce"))) Then
+                If selectedBrands.Contains(myReader("Vyrobce") & "") Then
                     sendItem.CheckState = CheckState.Checked
                 End If
             End While
