@@ -91,6 +91,7 @@ Public Class frmSyncConfig
                 ' The item key is the contact ID. Ulozit turns it back into a number with Val when
                 ' it writes the row.
                 item = New UltraListViewItem(rd("ID"))
+                item.Tag = rd("ID")
                 ' Appending "" turns a DBNull from the left join into an empty string.
                 item.Value = rd("Nazev") & ""
                 Me.lstDodavatelePovoleni.Items.Add(item)
@@ -141,6 +142,7 @@ Public Class frmSyncConfig
                 Dim neco As Object
                 Dim item2 As UltraListViewItem
                 item2 = New UltraListViewItem(rd("ID"))
+                item2.Tag = rd("ID")
                 item2.Value = rd("Nazev") & ""
                 Me.lstDodavateleSlouceni.Items.Add(item2)
                 item2.SubItems("Zkratka").Value = rd("JeDodavatel_Zkratka") & ""
@@ -406,6 +408,10 @@ Public Class frmSyncConfig
 
     Private Sub lstDodavateleSlouceni_ItemActivated(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinListView.ItemActivatedEventArgs) Handles lstDodavateleSlouceni.ItemActivated
 
+    End Sub
+
+    Private Sub lstDodavatele_ItemSelectionChanged(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinListView.ItemSelectionChangedEventArgs) Handles lstDodavatelePovoleni.ItemSelectionChanged, lstDodavateleSlouceni.ItemSelectionChanged
+        SetTlacitka()
     End Sub
 
     Private Sub lstDodavateleSlouceni_ItemCheckStateChanged(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinListView.ItemCheckStateChangedEventArgs) Handles lstDodavateleSlouceni.ItemCheckStateChanged
