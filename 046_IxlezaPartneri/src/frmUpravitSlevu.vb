@@ -3,6 +3,7 @@ Imports Core
 Imports System.Reflection
 Public Class frmUpravitSlevu
     Dim ID As Integer
+    Dim nacteno As Boolean
 
     Public Sub New(ByVal ID As Integer)
         InitializeComponent()
@@ -25,6 +26,7 @@ Public Class frmUpravitSlevu
                 nmSleva.Value = NETCore.Database.cSysnum(zaznam("Rabat_Procenta") & "")
             End If
             zaznam.Close()
+            nacteno = True
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         Finally
@@ -33,9 +35,11 @@ Public Class frmUpravitSlevu
     End Sub
 
     Private Sub frmUpravitSlevu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Saving happens only on OK. A failure goes to HandleErr but e.Cancel stays unset, so the
-        ' dialog still closes.
-        If Me.DialogResult = Windows.Forms.DialogResult.OK Then
+        ' Saving happens only on OK and only when the discount was loaded. A failure goes to
+        ' HandleErr and keeps the dialog open.
+        If Me.DialogResult = Windows.Forms.DialogResult.OK AndAlso Not nacteno Then
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+        ElseIf Me.DialogResult = Windows.Forms.DialogResult.OK Then
             Dim sleva As New SqlClient.SqlCommand
             sleva.Connection = NETCore.Database.Connection
             Try
@@ -48,6 +52,7 @@ Public Class frmUpravitSlevu
                 sleva.ExecuteNonQuery()
             Catch ex As Exception
                 NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+                e.Cancel = True
             Finally
                 NETCore.Database.Close(sleva)
             End Try
