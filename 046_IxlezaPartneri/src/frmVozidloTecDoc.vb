@@ -52,10 +52,18 @@ Public Class frmVozidloTecDoc
         btnMotor.Text = ""
         btnMotor.Enabled = False
 
-        ' Manufacturers are loaded for car type 1 with no preselection during construction, before
-        ' the form is shown. The buttons were just given empty texts, so SetButtonLayout hides all
-        ' three.
-        LoadCarManufacturers(1, -1)
+        ' Manufacturers are loaded for the given car type during construction, before the form is
+        ' shown. The passed manufacturer, model and engine are preselected when given, and
+        ' SetButtonLayout shows only the buttons that got a text. A vehicle with no catalogue link
+        ' (-1, or 0 from a NULL) starts at car type 1.
+        If CarType < 1 Then CarType = 1
+        LoadCarManufacturers(CarType, ManuID)
+        If ManuID > 0 Then LoadCarModels(CarType, ManuID, ModelID)
+        If ManuID > 0 AndAlso ModelID > 0 Then LoadCarEngines(CarType, ManuID, ModelID, EngineID)
+        iCarTypeID = CarType
+        iManuID = ManuID
+        iModelID = ModelID
+        iEngineID = EngineID
         SetButtonLayout()
 
     End Sub
