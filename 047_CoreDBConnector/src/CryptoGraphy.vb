@@ -50,7 +50,9 @@ Public Module CryptoGraphy
             doc.Load(mem)
             Return doc.InnerXml
 
-        Catch : End Try
+        Catch ex As Exception
+            Throw New InvalidDataException("Settings file could not be read or decrypted: " & File, ex)
+        End Try
         Return Nothing
     End Function
 
