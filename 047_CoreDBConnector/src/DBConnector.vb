@@ -58,7 +58,7 @@ Public Class DBConnector
             Dim CF = GetConnectFile(ScriptFile)
             Dim ConStr As String = "server=" & CF.DBServerName & ";Database=" &
                     CF.DBDatabaseName & ";User ID=" & _
-                        CF.DBUserName & ";password=" & CF.DBUserPwd
+                        CF.DBUserName & ";password=" & CF.DBUserPwd & ";Connect Timeout=" & CF.DBConTimeout
             ConStr = ConStr & IIf(CF.Pooling, ";Pooling=true;Min Pool Size=" & CF.PoolMinSize & ";Max Pool Size=" & CF.PoolMaxSize & ";", ";Pooling=false")
 
 
@@ -152,6 +152,7 @@ Public Class DBConnector
 
             Catch ex As Exception
                 Ixleza.Controls.UI.MsgboxTranslated(Err.Description, vbExclamation, Nothing, "")
+                Throw
             End Try
         End With
         Return Settings
