@@ -63,6 +63,11 @@ Public Class FrmConnectFileEdit
             TxtNazev.Focus()
             Return False
         End If
+        If Trim(TxtNazev.Text).IndexOfAny(System.IO.Path.GetInvalidFileNameChars()) >= 0 Then
+            Ixleza.Controls.UI.MsgboxTranslated("Název skriptu obsahuje nepovolené znaky.", MsgBoxStyle.Information, Nothing, "")
+            TxtNazev.Focus()
+            Return False
+        End If
         Return True
     End Function
 
