@@ -5,6 +5,7 @@ Public Class UI
             frm.Show()
         ElseIf Dialog = True Then
             frm.ShowDialog()
+            frm.Dispose()
         End If
 
     End Sub
