@@ -99,6 +99,8 @@ Friend Class frmConnect
     Public Function TestScript() As Boolean
         Dim ConADO As New SqlClient.SqlConnection
         Dim ConADOFiles As New SqlClient.SqlConnection
+        Dim bADODB As Boolean = False
+        Dim bADODBFiles As Boolean = False
         UP1.Visible = True
         UP1.Maximum = 4
         UP1.Value = 0
@@ -136,10 +138,12 @@ Friend Class frmConnect
             Me.Refresh()
             cADODBServer = Nothing
             Connections.ADODB = New ADODB.Connection
+            bADODB = True
             Connections.ADODB.ConnectionTimeout = 5000000
             Connections.ADODB.Open(Get_ConnectionString(cIniFile.DBServerName, cIniFile.DBDatabaseName), cIniFile.DBUserName, cIniFile.DBUserPwd)
 
             Connections.ADODBFiles = New ADODB.Connection
+            bADODBFiles = True
             Connections.ADODBFiles.ConnectionTimeout = 5000000
             Connections.ADODBFiles.Open(Get_ConnectionString(cIniFile.DBFilesServerName, cIniFile.DBFilesDatabaseName), cIniFile.DBFilesUserName, cIniFile.DBFilesUserPwd)
 
@@ -164,6 +168,12 @@ Friend Class frmConnect
             UP1.Visible = False
             Return True
         Catch
+            If bADODB AndAlso Connections.ADODB.State = Global.ADODB.ObjectStateEnum.adStateOpen Then
+                Connections.ADODB.Close()
+            End If
+            If bADODBFiles AndAlso Connections.ADODBFiles.State = Global.ADODB.ObjectStateEnum.adStateOpen Then
+                Connections.ADODBFiles.Close()
+            End If
             LblInfo.Text = "4. " & TSaver.TranslateObject(Me.Name.ToString, "ProgressErr", "Nelze otevřít databázi...CHYBA")
             UP1.Value = 4
             Me.Refresh()
@@ -258,6 +268,7 @@ Friend Class frmConnect
     ''' Picking a language switches the active translation at once, before OK.
     ''' </summary>
     Private Sub cboJazyk_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboJazyk.ValueChanged
+        If cboJazyk.SelectedItem Is Nothing Then Exit Sub
         TSaver.ActiveLanguage = cboJazyk.SelectedItem.DataValue
         iLangID = cboJazyk.SelectedItem.DataValue
     End Sub
