@@ -24,11 +24,12 @@ Partial Public Class AddSmlouvaPolozka
         Me.Text = "Položky smlouvy s: " & Partner.Nazev(Smlouva.IDPartner(iIDSmlouva))
         Me.ICaptionEditForm1.Text = Me.Text
 
+        Dim cmdCommadToExec As SqlClient.SqlCommand = Nothing
+        Dim RdrDataReader As SqlClient.SqlDataReader = Nothing
         Try
             Dim SQL As String = "SELECT * from DOKLADY where ID=@ID"
-            Dim cmdCommadToExec As New SqlClient.SqlCommand(SQL, Database.Connection)
+            cmdCommadToExec = New SqlClient.SqlCommand(SQL, Database.Connection)
             cmdCommadToExec.Parameters.AddWithValue("@ID", _documentId)
-            Dim RdrDataReader As SqlClient.SqlDataReader
 
             RdrDataReader = cmdCommadToExec.ExecuteReader
 
@@ -110,6 +111,10 @@ Partial Public Class AddSmlouvaPolozka
             Me.SetTlacitka()
 
         Catch Ex As System.Exception
+
+            If RdrDataReader IsNot Nothing AndAlso Not RdrDataReader.IsClosed Then
+                Database.Close(RdrDataReader, cmdCommadToExec)
+            End If
 
             ' The exception is not rethrown here, so unless the handler throws, execution
             ' continues to the cursor reset below.
