@@ -94,10 +94,12 @@ Partial Public Class AddSmlouvaPolozka
     ''' enabled. If the row is missing, the labels and buttons keep their previous state.
     ''' </summary>
     Private Sub NacistStavZpracovani()
+        Dim cmd As SqlClient.SqlCommand = Nothing
+        Dim dr As SqlClient.SqlDataReader = Nothing
         Try
-            Dim cmd As New SqlClient.SqlCommand("SELECT * FROM DOKLADY WHERE ID=@ID", Database.Connection)
+            cmd = New SqlClient.SqlCommand("SELECT * FROM DOKLADY WHERE ID=@ID", Database.Connection)
             cmd.Parameters.AddWithValue("@ID", Me._documentId)
-            Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
+            dr = cmd.ExecuteReader
             If dr.Read Then
                 ' Appending "" turns a DB null into an empty string, which Val reads as 0. Only a
                 ' stored value of 1 counts as signed.
@@ -138,6 +140,7 @@ Partial Public Class AddSmlouvaPolozka
             Database.Close(dr, cmd)
         Catch ex As Exception
             UI.MsgboxTranslated("Chyba při načítání stavu zpracování dokladu : " & Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then Database.Close(dr, cmd)
         End Try
     End Sub
 
