@@ -16,57 +16,59 @@ Partial Public Class AddSmlouvaPolozka
     Private Sub Prepocet2()
         If Loaded = False Or IsInPrepocet = True Then Exit Sub
         IsInPrepocet = True
+        Try
+            'Vytvareni spravnych hodnot v cizi mene podle sazeb
+            nmZaklad_Snizena_Cizi.Value = nmCelkem_Snizena_Cizi.Value / (1 + (VAT.UI.DPHSazbaSnizena / 100))
+            ' VAT is taken as the difference, so base plus VAT always equals the entered total, even
+            ' after the division rounds.
+            nmDPH_Snizena_Cizi.Value = nmCelkem_Snizena_Cizi.Value - nmZaklad_Snizena_Cizi.Value
 
-        'Vytvareni spravnych hodnot v cizi mene podle sazeb
-        nmZaklad_Snizena_Cizi.Value = nmCelkem_Snizena_Cizi.Value / (1 + (VAT.UI.DPHSazbaSnizena / 100))
-        ' VAT is taken as the difference, so base plus VAT always equals the entered total, even
-        ' after the division rounds.
-        nmDPH_Snizena_Cizi.Value = nmCelkem_Snizena_Cizi.Value - nmZaklad_Snizena_Cizi.Value
+            nmZaklad_Zakladni_Cizi.Value = nmCelkem_Zakladni_Cizi.Value / (1 + (VAT.UI.DPHSazbaZakladni / 100))
+            nmDPH_Zakladni_Cizi.Value = nmCelkem_Zakladni_Cizi.Value - nmZaklad_Zakladni_Cizi.Value
 
-        nmZaklad_Zakladni_Cizi.Value = nmCelkem_Zakladni_Cizi.Value / (1 + (VAT.UI.DPHSazbaZakladni / 100))
-        nmDPH_Zakladni_Cizi.Value = nmCelkem_Zakladni_Cizi.Value - nmZaklad_Zakladni_Cizi.Value
+            ' Divide picks the direction of the exchange rate. With a rate of 25, a foreign 100
+            ' becomes 2500 when multiplied, or 4 when divided.
+            If Divide = False Then
+                ' The exempt band carries no VAT, so only its base is converted.
+                nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value * nmKurz.Value
 
-        ' Divide picks the direction of the exchange rate. With a rate of 25, a foreign 100
-        ' becomes 2500 when multiplied, or 4 when divided.
-        If Divide = False Then
-            ' The exempt band carries no VAT, so only its base is converted.
-            nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value * nmKurz.Value
+                nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value * nmKurz.Value
+                nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value * nmKurz.Value
+                nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value * nmKurz.Value
 
-            nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value * nmKurz.Value
-            nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value * nmKurz.Value
-            nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value * nmKurz.Value
+                nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value * nmKurz.Value
+                nmDPH_Zakladni.Value = nmDPH_Zakladni_Cizi.Value * nmKurz.Value
+                nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value * nmKurz.Value
 
-            nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value * nmKurz.Value
-            nmDPH_Zakladni.Value = nmDPH_Zakladni_Cizi.Value * nmKurz.Value
-            nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value * nmKurz.Value
+            Else
+                nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value / nmKurz.Value
 
-        Else
-            nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value / nmKurz.Value
+                nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value / nmKurz.Value
+                nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value / nmKurz.Value
+                nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value / nmKurz.Value
 
-            nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value / nmKurz.Value
-            nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value / nmKurz.Value
-            nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value / nmKurz.Value
+                nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value / nmKurz.Value
+                nmDPH_Zakladni.Value = nmDPH_Zakladni_Cizi.Value / nmKurz.Value
+                nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value / nmKurz.Value
+            End If
 
-            nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value / nmKurz.Value
-            nmDPH_Zakladni.Value = nmDPH_Zakladni_Cizi.Value / nmKurz.Value
-            nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value / nmKurz.Value
-        End If
+            ' Needs a selected price type. Any other value leaves both grand totals unchanged.
+            Select Case CInt(cboTypCeny.SelectedItem.DataValue)
+                Case Globals.eTypyCen.CenaSDPH
+                    ' Prices with VAT sum the gross totals, with the exempt base counted as gross.
+                    nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmCelkem_Snizena_Cizi.Value + nmCelkem_Zakladni_Cizi.Value
+                    nmCelkem.Value = nmZaklad_Osvobozena.Value + nmCelkem_Snizena.Value + nmCelkem_Zakladni.Value
 
-        ' Needs a selected price type. Any other value leaves both grand totals unchanged.
-        Select Case CInt(cboTypCeny.SelectedItem.DataValue)
-            Case Globals.eTypyCen.CenaSDPH
-                ' Prices with VAT sum the gross totals, with the exempt base counted as gross.
-                nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmCelkem_Snizena_Cizi.Value + nmCelkem_Zakladni_Cizi.Value
-                nmCelkem.Value = nmZaklad_Osvobozena.Value + nmCelkem_Snizena.Value + nmCelkem_Zakladni.Value
+                Case Globals.eTypyCen.CenaBezDPH
+                    ' Prices without VAT sum only the bases.
+                    nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmZaklad_Snizena_Cizi.Value + nmZaklad_Zakladni_Cizi.Value
+                    nmCelkem.Value = nmZaklad_Osvobozena.Value + nmZaklad_Snizena.Value + nmZaklad_Zakladni.Value
 
-            Case Globals.eTypyCen.CenaBezDPH
-                ' Prices without VAT sum only the bases.
-                nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmZaklad_Snizena_Cizi.Value + nmZaklad_Zakladni_Cizi.Value
-                nmCelkem.Value = nmZaklad_Osvobozena.Value + nmZaklad_Snizena.Value + nmZaklad_Zakladni.Value
+            End Select
 
-        End Select
-
-        IsInPrepocet = False
+        Finally
+            IsInPrepocet = False
+        End Try
     End Sub
 
     Private Sub chkCiziMena_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCiziMena.CheckedChanged
