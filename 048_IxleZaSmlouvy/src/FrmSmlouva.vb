@@ -30,15 +30,18 @@ Public Class FrmSmlouva
     'Element je editován v režimu přidat
     Dim AddNewMode As Boolean = False
 
+    Dim bUlozeno As Boolean = False
+
 
     ''' <summary>
     ''' Fills the form from the row. When no row matches, the fields keep their designer values. A
     ''' failed read shows a message, and the tab controls still load after the Try.
     ''' </summary>
     Private Sub Nacist()
+        Dim dr As SqlClient.SqlDataReader = Nothing
         Try
             Dim cmd As New SqlClient.SqlCommand("SELECT * from SMLOUVY where ID=" & iID, Core.NETCore.Database.Connection)
-            Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
+            dr = cmd.ExecuteReader
             If dr.Read Then
                 LblCislo.Text = Trim(dr.Item("Cislo") & "")
                 TxtCislo.Text = Trim(dr.Item("Cislo_2") & "")
@@ -95,6 +98,7 @@ Public Class FrmSmlouva
 
         Catch
             Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.Exclamation, Nothing, "")
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
         End Try
 
         ' These run outside the Try, so they load even if the main read failed. An exception here
@@ -109,11 +113,12 @@ Public Class FrmSmlouva
 
     ''' <summary>
     ''' Writes the form back to the existing row. Text fields go in as parameters, while IDs, flags
-    ''' and dates are built into the SQL text. Exceptions go to HandleErr and are not rethrown, so
-    ''' the Closing handler carries on either way.
+    ''' and dates are built into the SQL text. Exceptions go to HandleErr and are not rethrown; the
+    ''' Closing handler keeps the dialog open when the save did not complete.
     ''' </summary>
     Public Sub Ulozit()
         Dim Prazdne As Boolean = True
+        bUlozeno = False
         Try
             Select Case AddNewMode
                 Case Is = False
@@ -183,6 +188,7 @@ Public Class FrmSmlouva
                     cmd.ExecuteNonQuery()
                     Core.NETCore.Database.Close(cmd)
             End Select
+            bUlozeno = True
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
@@ -265,6 +271,7 @@ Public Class FrmSmlouva
             Else
 
                 Ulozit()
+                If Not bUlozeno Then e.Cancel = True
             End If
 
         ElseIf AddNewMode = True Then
