@@ -64,7 +64,7 @@ Partial Public Class GeneratorPolozek
                 MainForm.GetNew.RaiseProgress(CInt(nmTyden.Value), iCnt, "Generování položek smlouvy...")
             Next
         ElseIf OptMesic.Checked Then
-            For iCnt = 0 To CInt(nmMesic.Value)
+            For iCnt = 1 To CInt(nmMesic.Value)
                 ' DateSerial carries an out-of-range day into the next month. For example, 31 Jan
                 ' 2023 plus one month gives 31 Feb, which becomes 3 Mar 2023.
                 SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value) + iCnt, DateAndTime.Day(DT_Splatnost.Value))
@@ -76,7 +76,7 @@ Partial Public Class GeneratorPolozek
                 MainForm.GetNew.RaiseProgress(CInt(nmMesic.Value), iCnt, "Generování položek smlouvy...")
             Next
         ElseIf OptKvartal.Checked Then
-            For iCnt = 0 To CInt(nmKvartal.Value)
+            For iCnt = 1 To CInt(nmKvartal.Value)
                 SplatnostNext = DateSerial(Year(DT_Splatnost.Value), Month(DT_Splatnost.Value) + (iCnt * 3), DateAndTime.Day(DT_Splatnost.Value))
                 If ChkVs.Checked Then
                     Call AddPolozka(SplatnostNext, iVS & Core.Utils.UtilsNumeric.FormatLong(iCnt, CInt(nmVSNext.Value)))
@@ -86,7 +86,7 @@ Partial Public Class GeneratorPolozek
                 MainForm.GetNew.RaiseProgress(CInt(nmKvartal.Value), iCnt, "Generování položek smlouvy...")
             Next
         ElseIf OptRok.Checked Then
-            For iCnt = 0 To CInt(nmRok.Value)
+            For iCnt = 1 To CInt(nmRok.Value)
                 SplatnostNext = DateSerial(Year(DT_Splatnost.Value) + iCnt, Month(DT_Splatnost.Value), DateAndTime.Day(DT_Splatnost.Value))
                 If ChkVs.Checked Then
                     Call AddPolozka(SplatnostNext, iVS & Core.Utils.UtilsNumeric.FormatLong(iCnt, CInt(nmVSNext.Value)))
