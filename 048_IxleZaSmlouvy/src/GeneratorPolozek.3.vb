@@ -139,7 +139,8 @@ Partial Public Class GeneratorPolozek
 
         ' CboMenaCizi.SelectedItem is read below, so the labels are only refreshed once the form
         ' is loaded and a currency is selected.
-        If Loaded = False Then Exit Sub
+        If Loaded = False OrElse CboMenaCizi.SelectedItem Is Nothing Then Exit Sub
+        If Not IsNumeric(CboMenaCizi.SelectedItem.DataValue) Then Exit Sub
 
         lblMena1.Text = Core.NETCore.Ciselniky.Ciselnik.GetItem(Core.Setting.SettingForMenaKurz.HlavniObchodniMena, 2)
         lblMena2.Text = lblMena1.Text
