@@ -276,7 +276,8 @@ Public Class Ralrolix_Smlouvy_Polozky
                 Database.DeleteRecord("DOKLADY", CInt(Grd.Selected.Rows(I).Cells("ID").Value), False, "")
             Next
             Nacist()
-        Catch
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
