@@ -325,7 +325,7 @@ Public Class Synaptic_Smlouvy
                 Nacist()
             End If
         Catch
-
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description)
         End Try
     End Sub
 
