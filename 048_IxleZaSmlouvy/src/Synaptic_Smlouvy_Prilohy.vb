@@ -128,11 +128,14 @@ Public Class Synaptic_Smlouvy_Prilohy
 
     Private Sub Edit()
         Try
-            ' With extended selection only the first selected row is opened. With no selection the
-            ' exception is swallowed and nothing happens.
+            ' With extended selection only the first selected row is opened. With no selection
+            ' nothing happens.
+            If Grd.Selected.Rows.Count = 0 Then Exit Sub
             Dim Frm As New AddPrilohaSmlouvy(Grd.Selected.Rows(0).Cells("ID").Value, iIDSmlouva, False)
             If Frm.ShowDialog() = Windows.Forms.DialogResult.OK Then Call Nacist()
-        Catch : End Try
+        Catch
+            MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+        End Try
     End Sub
 
     Private Sub Delete()
