@@ -89,12 +89,19 @@ Public Class frmAdvancedReporting
                         If zakaznikid <> -1 Then
                             m.CurrentValues.AddValue(zakaznikid)
                         Else
+                            report.Close()
+                            report.Dispose()
                             Exit Sub
                         End If
                     End If
                 Next
                 Core.NETCore.UserInterface.UI.TaskShow(Me, "IxleZa Advanced Reporting", "Probíhá generování přehledu...", "Generování přehledu může trvat i několik minut v závislosti na rozsahu a množství dat.")
+                Dim previous As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
                 Me.CrystalReportViewer1.ReportSource = report
+                If previous IsNot Nothing AndAlso previous IsNot report Then
+                    previous.Close()
+                    previous.Dispose()
+                End If
                 Core.NETCore.UserInterface.UI.TaskHide()
         End Select
     End Sub
