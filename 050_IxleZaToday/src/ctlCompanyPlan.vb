@@ -30,7 +30,9 @@ Public Class ctlCompanyPlan
         If IDPartner < 1 Then Exit Sub
 
         If bg.IsBusy Then
+            bg.WorkerSupportsCancellation = True
             bg.CancelAsync()
+            bg = New BackgroundWorker()
         End If
 
         Application.DoEvents()
@@ -59,7 +61,7 @@ Public Class ctlCompanyPlan
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub bg_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bg.RunWorkerCompleted
-        If e.Cancelled = False Then
+        If e.Cancelled = False AndAlso e.Error Is Nothing Then
             Me.SuspendLayout()
 
             Dim info As PartnerSellInfo = CType(e.Result, PartnerSellInfo)
