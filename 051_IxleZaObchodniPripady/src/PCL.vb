@@ -40,8 +40,9 @@ Public Class PCL
             cmd.ExecuteNonQuery()
 
         Catch Err As Exception
-            ' The error is reported here, and the dialog below still opens for ID.
+            ' The error is reported here and -1 is returned without opening the dialog.
             Core.NETCore.UI.ErrorHandler.HandleErr(Err, Reflection.MethodBase.GetCurrentMethod)
+            Return -1
         Finally
             Core.NETCore.Database.Close(cmd)
 
@@ -64,18 +65,20 @@ Public Class PCL
     End Sub
 
     Public Overrides Function List(ByVal IDPartner As Integer) As Integer
-        Dim form As New FrmList(IDPartner)
-        If form.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            ' Only the ID of the first selected row is returned.
-            Return CInt(CType(form.Pripady1.Grd, Infragistics.Win.UltraWinGrid.UltraGrid).Selected.Rows(0).Cells("ID").Value)
-        End If
+        Using form As New FrmList(IDPartner)
+            If form.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+                ' Only the ID of the first selected row is returned.
+                Return CInt(CType(form.Pripady1.Grd, Infragistics.Win.UltraWinGrid.UltraGrid).Selected.Rows(0).Cells("ID").Value)
+            End If
+        End Using
         Return -1
     End Function
     Public Overrides Function List() As Integer
-        Dim form As New FrmList()
-        If form.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            Return CInt(CType(form.Pripady1.Grd, Infragistics.Win.UltraWinGrid.UltraGrid).Selected.Rows(0).Cells("ID").Value)
-        End If
+        Using form As New FrmList()
+            If form.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+                Return CInt(CType(form.Pripady1.Grd, Infragistics.Win.UltraWinGrid.UltraGrid).Selected.Rows(0).Cells("ID").Value)
+            End If
+        End Using
         Return -1
     End Function
 
