@@ -5,6 +5,7 @@ Public Class Pripad
 
     Private iID As Integer = -1
     Private AddNewMode As Boolean = False
+    Private UlozitChyba As Boolean = False
     Public Sub New(ByVal ID As Integer, ByVal AddNewMode As Boolean)
 
         ' This call is required by the Windows Form Designer.
@@ -70,14 +71,15 @@ Public Class Pripad
 
         Dim cmd As New SqlClient.SqlCommand
         cmd.Connection = Core.NETCore.Database.Connection
+        UlozitChyba = False
 
         Try
-            ' Every save also resets Datum to now and ID_Zavedl to the current user, and writes a
+            ' Saving a new deal also sets Datum to now and ID_Zavedl to the current user, and writes a
             ' new Cislo from the series.
             cmd.CommandText = "UPDATE PRIPADY SET " & _
-                          "Cislo=@Cislo, " & _
+                          If(AddNewMode, "Cislo=@Cislo, " & _
                           "Datum=getdate(), " & _
-                          "ID_Zavedl=" & Core.CurrentConnection.mdCurrent.User.ID & ", " & _
+                          "ID_Zavedl=" & Core.CurrentConnection.mdCurrent.User.ID & ", ", "") & _
                           "ID_Vlastnik=" & CtlVlastnik.IDOsoba & ", " & _
                           "ID_Vyrizuje=" & CtlVyrizuje.IDOsoba & ", " & _
                           "ID_Kontakt=" & AX_Zakaznik1.IDKontakt & ", " & _
@@ -85,12 +87,13 @@ Public Class Pripad
                           "Poznamka=@Poznamka, " & _
                           "ID_Stav=" & cboStav.SelectedItem.DataValue & _
                           " WHERE ID=" & iID
-            cmd.Parameters.AddWithValue("@Cislo", Core.NETCore.DocumentSeries.Series.GetFinalSeries(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.DocumentSeries.Enums.DocumentType.ObchodniPripad).Number)
+            If AddNewMode Then cmd.Parameters.AddWithValue("@Cislo", Core.NETCore.DocumentSeries.Series.GetFinalSeries(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.DocumentSeries.Enums.DocumentType.ObchodniPripad).Number)
             cmd.Parameters.AddWithValue("@Poznamka", TxtPoznamka.Text)
 
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception
+            UlozitChyba = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         Finally
             Core.NETCore.Database.Close(cmd)
@@ -115,10 +118,11 @@ Public Class Pripad
     Private Sub Pripad_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Select Case DialogResult
             Case Windows.Forms.DialogResult.OK
-                ' A failed validation keeps the form open. A save error does not, because Ulozit
-                ' reports the error itself and the close goes on.
+                ' A failed validation keeps the form open, and so does a save error, which Ulozit
+                ' reports itself.
                 If ValidateForm() Then
                     Ulozit()
+                    If UlozitChyba Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
