@@ -249,7 +249,9 @@ Public Class Pripady
                     Nacist()
             End Select
         Catch ex As Exception
-
+            Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress()
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Nacist()
         End Try
 
     End Sub
