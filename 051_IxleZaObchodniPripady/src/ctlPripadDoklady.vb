@@ -87,7 +87,7 @@ Public Class ctlPripadDoklady
                        vbTab & vbTab & vbTab & vbTab & vbTab & "v_KONTAKTY_Nazev.Nazev as NazevFirmy, " & _
                        vbTab & vbTab & vbTab & vbTab & vbTab & "a_Ciselnik.Val_2 as Mena, " & _
                        vbTab & vbTab & vbTab & vbTab & vbTab & "DOKLADY.Castka_Zaklad as CastkaCizi,  " & _
-                       vbTab & vbTab & vbTab & vbTab & vbTab & "a_Ciselnik.Val_2 as MenaCizi FROM" & vbTab & vbTab & vbTab & "DOKLADY " & _
+                       vbTab & vbTab & vbTab & vbTab & vbTab & "a_Ciselnik1.Val_2 as MenaCizi FROM" & vbTab & vbTab & vbTab & "DOKLADY " & _
                        vbTab & vbTab & vbTab & vbTab & vbTab & "LEFT JOIN " & _
                        vbTab & vbTab & vbTab & vbTab & vbTab & "PRIPADY_Doklady ON DOKLADY.ID = PRIPADY_Doklady.ID_Doklad " & _
                        vbTab & vbTab & vbTab & vbTab & vbTab & "LEFT JOIN " & _
@@ -327,7 +327,7 @@ Public Class ctlPripadDoklady
                     Delete()
                 Case "Doklad"
                     ' This and Uhrada act on the first selected row only. Any exception from a
-                    ' tool action is dropped here without a message; Add and Delete report their
+                    ' tool action is reported here; Add and Delete report their
                     ' own errors before it gets this far.
                     Core.NETCore.Doklady.UniversalController.Open(CInt(Grd.Selected.Rows(0).Cells("ID_Doklad").Value))
                 Case "Export"
@@ -337,7 +337,8 @@ Public Class ctlPripadDoklady
                 Case "Uhrada"
                     Core.Uhrady.Uhrada.UHRADY_Show(CInt(Grd.Selected.Rows(0).Cells("ID_Doklad").Value & ""))
             End Select
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
