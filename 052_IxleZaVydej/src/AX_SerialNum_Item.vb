@@ -156,7 +156,9 @@ Public Class AX_SerialNum_Item
 
                 Nacist()
             End If
-        Catch
+            new_Frm.Dispose()
+        Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
 
