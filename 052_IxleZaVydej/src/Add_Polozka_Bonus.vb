@@ -108,6 +108,8 @@ Public Class Add_Polozka_Bonus
 #Region "   Nacist + Ulozit"
 
     Private OriginValue As Double = 0
+    Private OriginBody As Double = 0
+    Private SaveFailed As Boolean = False
 
     Private Sub Nacist()
         Dim cmd As New SqlClient.SqlCommand
@@ -161,6 +163,7 @@ Public Class Add_Polozka_Bonus
             Else
 
                 nmBodyCelkem.Value = Doklady.Vydane.Polozka.BonusPoints(iID)
+                OriginBody = nmBodyCelkem.Value
                 ' The per-unit value is not stored. It is derived back from the saved total, e.g.
                 ' 30 points over quantity 3 gives 10.
                 nmBody.Value = nmBodyCelkem.Value / CtlCeny1.nmeMnozstvi.Value
@@ -183,6 +186,7 @@ Public Class Add_Polozka_Bonus
 
     Private Sub Ulozit()
         Dim cmd As New Core.IxlezaSQLCommand
+        SaveFailed = False
 
         Try
             ' Prices are saved before the row update.
@@ -221,6 +225,7 @@ Public Class Add_Polozka_Bonus
             Core.NETCore.BonusSystem.BonusPoints.AddUsedPoints(iIDDoklad, iID, nmBodyCelkem.Value, "Prodej za body")
 
         Catch ex As Exception
+            SaveFailed = True
             HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             Database.Close(cmd)
@@ -275,6 +280,11 @@ Public Class Add_Polozka_Bonus
 
         If Not Me.CtlCeny1.ValidatePrices Then Return False
 
+        If nmBodyCelkem.Value > iAvailablePoints + OriginBody Then
+            MsgBox("Zákazník nemá dostatek bodů.", MsgBoxStyle.Information)
+            Return False
+        End If
+
         Return True
     End Function
 
@@ -292,6 +302,7 @@ Public Class Add_Polozka_Bonus
 
             If ValidateForm() Then
                 Call Ulozit()
+                If SaveFailed Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -385,7 +396,10 @@ Public Class Add_Polozka_Bonus
 
             SetButtonLayout()
 
-        Catch
+        Catch ex As Exception
+            BtnOK.Enabled = False
+            BtnRetry.Enabled = False
+            HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
 
