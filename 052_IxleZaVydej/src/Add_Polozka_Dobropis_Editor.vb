@@ -65,7 +65,7 @@ Public Class Add_Polozka_Dobropis_Editor
             ' date bounds cover whole days: 1.1.2024 to 31.1.2024 becomes 00:00:00 on the first
             ' and 23:59:59 on the last. The dd.MM.yyyy literal is parsed under the SQL Server
             ' session's date format settings.
-            SQL1 = "SELECT   " & _
+            SQL1 = "SELECT DISTINCT  " & _
                 "   DOKLADY.ID,  " & _
                 "              DOKLADY_Polozky.ID as IDPolozka ,  " & _
                 "              DOKLADY.ID_Kontakt,   " & _
@@ -335,7 +335,7 @@ Public Class Add_Polozka_Dobropis_Editor
             ' Without a credit note ID (below 1) nothing is queried, and the right grid keeps
             ' whatever it was bound to.
             If iIDDobropis < 1 Then
-                Exit Sub
+                Exit Try
             Else
 
                 ' The SQL below appends " AND ...", so this filter must begin with WHERE.
@@ -393,7 +393,7 @@ Public Class Add_Polozka_Dobropis_Editor
     End Sub
 
     Private Sub Grd_Polozky_Dobropis_AfterSelectChange(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.AfterSelectChangeEventArgs) Handles Grd_Polozky_Dobropis.AfterSelectChange
-
+        Call Set_Tlacitka()
     End Sub
 
     Private Sub Grd_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles Grd_Polozky_Dobropis.InitializeLayout
