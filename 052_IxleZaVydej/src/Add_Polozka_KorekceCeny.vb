@@ -12,6 +12,7 @@ Public Class Add_Polozka_KorekceCeny
     Private iReadOnlyMsg As String = ""
     Private iJeDobropis As Boolean = False
     Private OriginValue As Double = 0
+    Private SaveFailed As Boolean = False
 
     ''' <summary>
     ''' ID of origin item document = sum (value of wich is origin documetn lowered during this correction)
@@ -135,7 +136,7 @@ Public Class Add_Polozka_KorekceCeny
             ' Percentage of the original total. Example: original 200, correction -20, so (100 /
             ' 200) * -20 = -10. Loaded is still False here, so the percentage handler does not
             ' write nmValue back.
-            Me.nmKorekceProcenta.Value = (100 / tmp) * Me.nmValue.Value
+            If tmp <> 0 Then Me.nmKorekceProcenta.Value = (100 / tmp) * Me.nmValue.Value
 
             Me.ShowCorrection()
         Catch ex As Exception
@@ -173,6 +174,7 @@ Public Class Add_Polozka_KorekceCeny
             ' time and the current quantity.
             If Not Me.AddNewMode Then Call Core.NETCore.Warehouse.Vydejka.CreateItem_DeletedList(Me.iID, Me.OriginValue, Me.CtlCeny1.Mnozstvi)
         Catch ex As Exception
+            Me.SaveFailed = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         Finally
             Core.NETCore.Database.Close(conn)
@@ -225,7 +227,9 @@ Public Class Add_Polozka_KorekceCeny
     Private Sub Add_Polozka_text_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If Me.DialogResult = System.Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
+                Me.SaveFailed = False
                 Me.Ulozit()
+                If Me.SaveFailed Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -331,7 +335,9 @@ Public Class Add_Polozka_KorekceCeny
             Dim tmp As Double = Me.nmKorekcePred.Value
             ' Setting the percentage raises nmKorekceProcenta_ValueChanged, which recomputes
             ' nmValue from it, so these two handlers feed each other.
-            Me.nmKorekceProcenta.Value = (100 / tmp) * Me.nmValue.Value
+            If tmp <> 0 Then
+                Me.nmKorekceProcenta.Value = (100 / tmp) * Me.nmValue.Value
+            End If
 
             Me.ShowCorrection()
         End If
