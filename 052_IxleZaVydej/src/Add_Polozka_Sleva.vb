@@ -17,6 +17,7 @@ Public Class Add_Polozka_Sleva
     Dim iIDKontakt As Integer = -1
     Dim iReadOnly As Boolean = False
     Dim iReadOnlyMsg As String = ""
+    Dim iSaveOK As Boolean = False
 
 
     Public Sub New(ByVal ID As Integer, ByVal IDDoklad As Integer, ByVal IDMena As Integer, ByVal IDMenaCizi As Integer, ByVal IDKontakt As Integer, ByVal Kurz As Double, ByVal AddNewMode As Boolean, ByVal isReadOnly As Boolean, ByVal isReadOnlyMsg As String)
@@ -196,6 +197,7 @@ Public Class Add_Polozka_Sleva
         ' whatever sign was typed. Quantity is fixed at 1, so unit and total columns get the same
         ' value.
         Try
+            iSaveOK = False
             'SLEVA SE UKLADA JAKO ZAPORNA POLOZKA
             cmd.CommandText = "UPDATE     DOKLADY_Polozky " & _
             "SET        ID_Produkt = -1, " & _
@@ -274,6 +276,7 @@ Public Class Add_Polozka_Sleva
                 'POKUD JE SLEVA JINA, TAK MAZE VSECHNY ZAZNAMY
                 BonusSystem.BonusPoints.RemoveUsedPointsByDocumentItemID(Me.iID)
             End If
+            iSaveOK = True
 
         Catch ex As Exception
             Try
@@ -379,6 +382,7 @@ Public Class Add_Polozka_Sleva
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
+                    If Not iSaveOK Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
@@ -423,6 +427,7 @@ Public Class Add_Polozka_Sleva
         ' first.
         If AddNewMode Then
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(842), MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
+            If Not ValidateForm() Then Exit Sub
 
             'JE TO NOVA POLOZKA A MAJI SE VYPLNIT PREDKONTACE
             Ulozit() 'ULOZI DOKLAD
@@ -442,6 +447,7 @@ Public Class Add_Polozka_Sleva
         ' first.
         If AddNewMode Then
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(843), MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
+            If Not ValidateForm() Then Exit Sub
 
             'JE TO NOVA POLOZKA A MAJI SE VYPLNIT PREDKONTACE
             Ulozit() 'ULOZI DOKLAD
