@@ -317,6 +317,7 @@ Public Class Add_Polozka_Zbozi
                 DatumZarukyDo = DatumZarukyDo.AddYears(Val(SQLReader.Item("Zaruka_Roky") & ""))
                 DatumZarukyDo = DatumZarukyDo.AddMonths(Val(SQLReader.Item("Zaruka_Mesice") & ""))
                 DatumZarukyDo = DatumZarukyDo.AddDays(Val(SQLReader.Item("Zaruka_Dny") & ""))
+                Me.txeZakukaDo.Text = Format(DatumZarukyDo, "dd.MM.yyyy")
 
             End If
             SQLReader.Close()
@@ -447,6 +448,7 @@ Public Class Add_Polozka_Zbozi
         ' A product is required, but the price is computed for its group (IDSkupina) in the
         ' session's warehouse, using the selected rule.
         If CtlProductGroup1.IDPodprodukt > 0 Then
+            If Me.cboRefCena.SelectedItem Is Nothing Then Exit Sub
             Me.nmCenaNakupni.Value = Core.NETCore.Ceny.Nakupni.Skupinove.GetRCPrice(CtlProductGroup1.IDSkupina, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, CInt(Me.cboRefCena.SelectedItem.DataValue), Me.chkVzdyPravidlem.Checked, Core.Shared.NETCore.Ceny.Enums.RefferencePriceLevel.Skupina)
         Else
             Call Ixleza.Controls.UI.MsgboxTranslated("Pokud není nalezena karta, nelze určit nákupní/referenční cenu.", MsgBoxStyle.Information, Nothing, "")
