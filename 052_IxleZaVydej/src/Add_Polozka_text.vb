@@ -19,6 +19,7 @@ Public Class Add_Polozka_text
     Dim iReadOnly As Boolean = False
     Dim iReadOnlyMsg As String = ""
     Dim iJeDobropis As Boolean = False
+    Dim SaveOK As Boolean = False
 
     Public Sub New(ByVal ID As Integer, ByVal IDDoklad As Integer, ByVal IDMena As Integer, ByVal IDMenaCizi As Integer, ByVal IDKontakt As Integer, ByVal Kurz As Double, ByVal AddNewMode As Boolean, ByVal isReadOnly As Boolean, ByVal isReadOnlyMsg As String, ByVal JeDobropis As Boolean)
 
@@ -142,6 +143,7 @@ Public Class Add_Polozka_text
         cmd.Connection = Database.Connection
         ' ----------------------------------------------------------------------------------------
 
+        SaveOK = False
         Try
 
             ' Only an UPDATE is issued, so the row with iID must already exist, even in
@@ -160,13 +162,14 @@ Public Class Add_Polozka_text
 
             cmd.ExecuteNonQuery()
 
+            ' The prices and the negative flag are saved only after the UPDATE above succeeds.
+            CtlCeny1.Ulozit(iID, chkMinusem.Checked, 0)
+            SaveOK = True
+
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
         Finally
             Database.Close(cmd)
-            ' This runs in Finally, so the prices and the negative flag are saved even when the
-            ' UPDATE above throws.
-            CtlCeny1.Ulozit(iID, chkMinusem.Checked, 0)
         End Try
         ' ----------------------------------------------------------------------------------------
     End Sub
@@ -217,6 +220,7 @@ Public Class Add_Polozka_text
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If Not SaveOK Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -238,6 +242,7 @@ Public Class Add_Polozka_text
     Private Sub BtnPredkontace_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnPredkontace.Click
         If AddNewMode Then
             If Ixleza.Controls.UI.MsgboxTranslated(846, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                If Not ValidateForm() Then Exit Sub
                 Ulozit()
 
                 ' The line is saved now, so a later cancel must not delete it.
@@ -255,6 +260,7 @@ Public Class Add_Polozka_text
     Private Sub BtnCleneniDPH_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCleneniDPH.Click
         If AddNewMode Then
             If Ixleza.Controls.UI.MsgboxTranslated(847, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                If Not ValidateForm() Then Exit Sub
                 Ulozit()
 
                 AddNewMode = False
