@@ -4,6 +4,7 @@ Imports System.Data.SqlClient
 Public Class Add_SerNum
     Inherits Ixleza.Controls.IForm
     Private iID As Integer = -1
+    Private bUlozeno As Boolean = False
 
     Sub New(ByVal ID As Integer)
         MyBase.New()
@@ -39,12 +40,14 @@ Public Class Add_SerNum
 
     Private Sub Ulozit()
         Dim cmdA As New SqlCommand
+        bUlozeno = False
         cmdA.Connection = Core.NETCore.Database.Connection
         Try
             cmdA.CommandText = "UPDATE	DOKLADY_Polozky_Sernum SET Cislo=@Cislo where ID=" & iID
             cmdA.Parameters.AddWithValue("@Cislo", Trim(Me.TxtNazev.Text))
-            ' A failure here is only reported. The close still proceeds with DialogResult OK.
+            ' A failure here is reported and the dialog stays open.
             cmdA.ExecuteNonQuery()
+            bUlozeno = True
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
@@ -77,6 +80,7 @@ Public Class Add_SerNum
         Select Case DialogResult
             Case DialogResult.OK
                 If ValidateForm() Then Call Ulozit() Else e.Cancel = True
+                If Not e.Cancel AndAlso Not bUlozeno Then e.Cancel = True
         End Select
     End Sub
 
