@@ -70,7 +70,7 @@ Public Class Add_ZalohaDPHDoklad
 
 
     ''' <summary>
-    ''' Errors go to HandleErr and are not rethrown, so the form still closes after a failed save.
+    ''' Errors go to HandleErr and are rethrown, so the caller can keep the form open after a failed save.
     ''' Only Cislo is sent as a parameter; dates and amounts are written into the SQL text by
     ''' cSQLDat and cSQLnum.
     ''' </summary>
@@ -98,6 +98,7 @@ Public Class Add_ZalohaDPHDoklad
             Prikaz.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Throw
         Finally
             Database.Close(Prikaz)
         End Try
@@ -105,14 +106,18 @@ Public Class Add_ZalohaDPHDoklad
 
     ''' <summary>
     ''' BtnPrint also has DialogResult.OK, so after printing the form closes through the OK branch
-    ''' and saves; the save runs after the print. Storno, the window's close box and every other
+    ''' and saves; the print itself saves first as well. Storno, the window's close box and every other
     ''' non-OK close take Case Else.
     ''' </summary>
     Private Sub Add_ZalohaDPHDoklad_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Select Case DialogResult
             Case System.Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
-                    Ulozit()
+                    Try
+                        Ulozit()
+                    Catch ex As Exception
+                        e.Cancel = True     'Nepovolit zavření
+                    End Try
                 Else
                     e.Cancel = True     'Nepovolit zavření
                 End If
@@ -147,6 +152,12 @@ Public Class Add_ZalohaDPHDoklad
     Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
         ' The report is limited to the row iID together with the print_Faktury row iIDZaloha;
         ' iIDZaloha also picks the customer passed to the print dialog.
+        Try
+            Ulozit()
+        Catch ex As Exception
+            Me.DialogResult = System.Windows.Forms.DialogResult.None
+            Exit Sub
+        End Try
         Dim sFormule As String = "{DOKLADY_Zalohy_DPHDoklady.ID} = " & iID & " and {print_Faktury.ID} = " & iIDZaloha
         Core.Printing.UI.PrintDialog(301, sFormule, Translator.LocalizedString(193), Me, Doklady.Vydane.Doklad.IDOdberatel(iIDZaloha))
     End Sub
