@@ -48,7 +48,7 @@ Public Class AdminEdit
 
             Command.CommandText = _
 "UPDATE		DOKLADY SET		ID_Kontakt=" & AX_Zakaznik1.IDKontakt & ", " & _
-" 			ID_Prijemce=" & AX_Zakaznik2.IDProvozovna & ", " & _
+" 			ID_Prijemce=" & IIf(AX_Zakaznik2.IDProvozovna > 0, AX_Zakaznik2.IDProvozovna, AX_Zakaznik2.IDKontakt) & ", " & _
 "			Cislo_Dokladu=@Cislo_Dokladu WHERE		ID=" & iIDDoklad
             Command.Parameters.AddWithValue("@Cislo_Dokladu", TxtCislo.Text & "")
 
