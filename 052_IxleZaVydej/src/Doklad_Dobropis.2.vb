@@ -6,6 +6,8 @@ Imports Core.NETCore
 Partial Public Class Doklad_Dobropis
     Inherits Ixleza.Controls.IForm
 
+    Private bUlozeno As Boolean
+
     Private Sub Nacist()
         Dim Com As New SqlClient.SqlCommand
         Com.Connection = Core.NETCore.Database.Connection
@@ -35,7 +37,7 @@ Partial Public Class Doklad_Dobropis
                 Me.nm_Rok.Value = Val(Reader.Item("UCT_Rok") & "")
                 Core.NETCore.Partneri.UI.FillListOfPaymentOptions(Me.CboFormaUhrady, Val(Reader.Item("ID_FormaUhrady") & ""), Core.NETCore.Payments.Enums.PaymentTypes.ReceivedInvoice, -1, "")
                 Me.txtPoznamka.Text = Trim(Reader.Item("Poznamka") & "")
-                Me.txtPoznamkaTisk.Text = Reader.Item("Poznamka_pro_tisk") & " "
+                Me.txtPoznamkaTisk.Text = Reader.Item("Poznamka_pro_tisk") & ""
                 Me.DT_OdeslaniDobropisu.Value = Reader.Item("Datum_Odeslani")
                 Me.DT_PrijetiDobropisu.Value = Reader.Item("Datum_Prijeti")
                 Core.NETCore.Ciselniky.Ciselnik.FillList(10, CboZpusobOdeslani, 1, Val(Reader.Item("ID_ZpusobOdeslani") & ""), True, " ", Core.CoreOld.enums_CntrSortType.None, Core.CoreOld.enums_CntrSortOrder.Ascending)
@@ -61,6 +63,7 @@ Partial Public Class Doklad_Dobropis
         Dim Com As New SqlClient.SqlCommand
         Com.Connection = Core.NETCore.Database.Connection
 
+        bUlozeno = False
         Try
             ' Dates go through cSQLDat and text through CorrectSQLString with limits of 500, 200
             ' and 30. Combo values are concatenated as they are, so each combo needs a selected
@@ -83,6 +86,7 @@ Partial Public Class Doklad_Dobropis
 
             If Core.Periody.Overovani.Uzamceno(iID) Then
             End If
+            bUlozeno = True
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
@@ -134,6 +138,7 @@ Partial Public Class Doklad_Dobropis
         If Me.DialogResult = System.Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If Not bUlozeno Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -160,6 +165,7 @@ Partial Public Class Doklad_Dobropis
             Else
                 Ulozit()
             End If
+            If Not bUlozeno Then Exit Sub
             If Not Vydane.Doklad.ZapsanoNaSklad(iID) Then
                 ' Declining the stock write, or a failed write, also cancels printing.
                 If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1113), MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then
@@ -216,6 +222,7 @@ Partial Public Class Doklad_Dobropis
         If AddNewMode Then
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(824), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                 Ulozit()
+                If Not bUlozeno Then Cancel = True
                 AddNewMode = False
             Else
                 Cancel = True
@@ -236,6 +243,7 @@ Partial Public Class Doklad_Dobropis
                     ' The header is saved before reposting because both reposting calls take only
                     ' the document ID.
                     Ulozit()
+                    If Not bUlozeno Then Exit Sub
                     Core.NETCore.Accounting.Uctovani.PreuctovatDoklad(iID)
                     Core.NETCore.Accounting.VAT.VATAccounting.PreuctovatDoklad(iID)
                 End If
@@ -253,6 +261,7 @@ Partial Public Class Doklad_Dobropis
         Try
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(826), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                 Ulozit()
+                If Not bUlozeno Then Exit Sub
                 Core.NETCore.Accounting.Uctovani.PreuctovatDoklad(iID)
                 Core.NETCore.Accounting.VAT.VATAccounting.PreuctovatDoklad(iID)
             End If
