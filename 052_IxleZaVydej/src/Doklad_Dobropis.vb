@@ -46,7 +46,7 @@ Partial Public Class Doklad_Dobropis
                 ' Or does not short-circuit, so the access-right check runs even for supervisors.
                 ' For printed notes, a user with the right can unlock as well as a supervisor.
                 If CurrentConnection.mdCurrent.User.IsSupervisor Or NETCore.Users.AccessRightManager.OveritOpravneni(373, False) Then InfoLabel1.UnlockButton = True
-            ElseIf NETCore.Doklady.Vydane.Doklad.SentByEmail(iID) Then
+            ElseIf NETCore.Doklady.Vydane.Doklad.SentByEmail(iID) AndAlso Not Core.Periody.Overovani.Uzamceno(iID) Then
                 InfoLabel1.InfoType = InfoLabel.InfoLabelType.Info
                 InfoLabel1.SetInfoText("Doklad byl odeslán e-mailem.", Me.Height)
                 IsReadOnly = False
