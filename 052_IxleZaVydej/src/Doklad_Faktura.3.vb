@@ -149,7 +149,7 @@ Partial Public Class Doklad_Faktura
     End Sub
 
     Private Sub CboDoprava_ValueChanged(sender As Object, e As EventArgs) Handles CboDoprava.ValueChanged
-        If Doprava.IsZasilkovna(Doprava.DopravniSluzbakDoprave(CInt(CboDoprava.SelectedItem.DataValue))) Then
+        If CboDoprava.SelectedItem IsNot Nothing AndAlso Doprava.IsZasilkovna(Doprava.DopravniSluzbakDoprave(CInt(CboDoprava.SelectedItem.DataValue))) Then
 
             ' Branches are listed only for the Zásilkovna service, and the current branch ID is
             ' passed along with the combo.
