@@ -115,12 +115,13 @@ Partial Public Class Doklad_FakturaZalohova
     End Sub
 
     ''' <summary>
-    ''' Only the flag and the info text change here. The controls follow the new flag the next time
-    ''' SetControls runs.
+    ''' Only the flag and the info text change here. The controls are then refreshed by
+    ''' SetControls to follow the new flag.
     ''' </summary>
     Private Sub InfoLabel1_OnUlock() Handles InfoLabel1.OnUlock
         Me.InfoLabel1.ResetInfoText()
         IsReadOnly = False
+        Me.SetControls()
     End Sub
 
     ''' <summary>
