@@ -7,6 +7,7 @@ Partial Public Class Doklad_FakturaZalohova
     Inherits Ixleza.Controls.IForm
 
 #Region "Deklarace"
+    Private bUlozeno As Boolean
 #End Region
 
 #Region "Nacist"
@@ -93,6 +94,8 @@ Partial Public Class Doklad_FakturaZalohova
 
         Try
 
+            bUlozeno = False
+
             ' The tabs are only whitespace inside the SQL text. Datum_ZdanPlneni is always cleared
             ' and ID_Doprava is always -1 for this document.
             sqlConn.CommandText = _
@@ -126,6 +129,8 @@ Partial Public Class Doklad_FakturaZalohova
             CtlOdberatel1.UlozitOdberatele()
 
             Dim bUzamceno = Periody.Overovani.Uzamceno(iID)
+
+            bUlozeno = True
 
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
@@ -193,9 +198,10 @@ Partial Public Class Doklad_FakturaZalohova
     Private Sub Frm_VydanyDoklad_Faktura_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If Me.DialogResult = System.Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
-                ' Ulozit reports its own errors through HandleErr and does not rethrow, so the
-                ' form still closes after a failed save.
+                ' Ulozit reports its own errors through HandleErr and does not rethrow, so a
+                ' failed save cancels the close here.
                 Ulozit()
+                If Not bUlozeno Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -221,11 +227,13 @@ Partial Public Class Doklad_FakturaZalohova
 
             If MsgBox(Translator.LocalizedString(828), MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
             Me.Ulozit()
+            If Not bUlozeno Then Exit Sub
             ' After the first save the record is no longer a draft, so a later cancel must not
             ' delete it.
             AddNewMode = False
         Else
             Me.Ulozit()
+            If Not bUlozeno Then Exit Sub
         End If
 
         'Ted vytisknu
@@ -281,6 +289,10 @@ Partial Public Class Doklad_FakturaZalohova
             Else
                 'Uloz
                 Me.Ulozit()
+                If Not bUlozeno Then
+                    Cancel = True
+                    Exit Sub
+                End If
                 ' Same as for printing: once saved, a cancel keeps the record instead of deleting
                 ' it.
                 AddNewMode = False
