@@ -12,6 +12,7 @@ Partial Public Class Doklad_Faktura_Za_Body
     Inherits Ixleza.Controls.IForm
 
 #Region "Variables"
+    Private bUlozeno As Boolean
 
 #End Region
 
@@ -113,6 +114,7 @@ Partial Public Class Doklad_Faktura_Za_Body
     Sub Ulozit()
         Dim SQLc As New SqlClient.SqlCommand
         SQLc.Connection = Database.Connection
+        bUlozeno = False
         Try
 
 
@@ -147,6 +149,7 @@ Partial Public Class Doklad_Faktura_Za_Body
             ' Recipient and customer are saved only if the header update did not throw.
             CtlPrijemce1.UlozitPrijemce()
             CtlOdberatel1.UlozitOdberatele()
+            bUlozeno = True
 
             ' Runs only after the header, recipient and customer were all saved without an
             ' exception.
@@ -232,6 +235,7 @@ Partial Public Class Doklad_Faktura_Za_Body
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If Not bUlozeno Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -297,6 +301,7 @@ Partial Public Class Doklad_Faktura_Za_Body
                 Else
                     If Not ValidateForm() Then Exit Sub
                     Ulozit()
+                    If Not bUlozeno Then Exit Sub
                     ' Clearing AddNewMode stops a later Cancel close from deleting the document
                     ' that was just saved.
                     AddNewMode = False
@@ -305,6 +310,7 @@ Partial Public Class Doklad_Faktura_Za_Body
                 ' An existing document is saved without asking, but only if validation passes.
                 If Not ValidateForm() Then Exit Sub
                 Ulozit()
+                If Not bUlozeno Then Exit Sub
             End If
 
             If Not Doklady.Vydane.Doklad.ZapsanoNaSklad(ID) Then
@@ -382,6 +388,7 @@ Partial Public Class Doklad_Faktura_Za_Body
         If AddNewMode Then
             If MsgBox(" A T E N C E !!!  Nový doklad není uložen v databázi. Chcete jej uložit před naskladněním ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Ulozit()
+                If Not bUlozeno Then Cancel = True : Exit Sub
                 ' Clearing AddNewMode stops a later Cancel close from deleting the saved document.
                 AddNewMode = False
             Else
