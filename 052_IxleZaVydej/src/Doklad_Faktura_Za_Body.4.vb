@@ -104,7 +104,7 @@ Partial Public Class Doklad_Faktura_Za_Body
     Private Sub CboDoprava_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboDoprava.ValueChanged
         ' Only a carrier whose delivery service is Zasilkovna gets a branch choice; the combo's
         ' data value is taken as the carrier id.
-        If Dopravy.Doprava.IsZasilkovna(Dopravy.Doprava.DopravniSluzbakDoprave(CInt(CboDoprava.SelectedItem.DataValue))) = True Then
+        If CboDoprava.SelectedItem IsNot Nothing AndAlso Dopravy.Doprava.IsZasilkovna(Dopravy.Doprava.DopravniSluzbakDoprave(CInt(CboDoprava.SelectedItem.DataValue))) = True Then
             ' The currently stored branch id is passed along with the combo to fill.
             NETCore.Dopravy.Doprava.ListOfZasilkovnaBranches(cboDopravaPoddoprava, iIDDopravaPoddoprava)
             cboDopravaPoddoprava.Enabled = True
