@@ -70,7 +70,7 @@ Partial Class Doklad_Faktura_Za_Body
         'Pokud je nastaveno Oprávnění editace vyfakturovaného dokladu - 373 umožní editovat doklad, i když je vystaven v jiném období
       End If
       IsReadOnly = True
-    ElseIf IsOdeslanoemailem Then
+    ElseIf IsOdeslanoemailem AndAlso Not IsUzamceno Then
       IxlezaInfoPanel1.InitInfoPanel("INFO", "Doklad byl odeslán e-mailem.", Core.IxlezaInfoPanel.LabelTypes.Info, False)
       IsReadOnly = False
     ElseIf IsUzamceno Then
