@@ -79,12 +79,15 @@ Partial Public Class Doklad_Paragon
 
     End Sub
 
+    Private bUlozeno As Boolean
+
     ''' <summary>
     ''' The header UPDATE runs first, then the recipient and customer controls save their own data.
     ''' </summary>
     Public Sub Ulozit()
         Dim Cmd As New SqlCommand
 
+        bUlozeno = False
         Cmd.Connection = Core.NETCore.Database.Connection
         Try
             Cmd.CommandText = "UPDATE         DOKLADY SET					" &
@@ -94,6 +97,11 @@ Partial Public Class Doklad_Paragon
                                              "						UCT_Rok=" & nm_Rok.Value & ", " &
                                              "						UCT_Mesic=" & CboMesic.SelectedItem.DataValue & " " &
                                 "WHERE          ID=" & iID
+            Cmd.ExecuteNonQuery()
+
+            Cmd.CommandText = "UPDATE DOKLADY_CustomInfo SET ID_Doprava_Poddoprava=@Poddoprava WHERE ID_Doklad=@ID"
+            Cmd.Parameters.AddWithValue("@Poddoprava", CInt(Val(cboDopravaPoddoprava.Value & "")))
+            Cmd.Parameters.AddWithValue("@ID", iID)
             Cmd.ExecuteNonQuery()
 
             CtlPrijemce1.UlozitPrijemce()
@@ -109,6 +117,8 @@ Partial Public Class Doklad_Paragon
                 Core.NETCore.Doklady.Vydane.Doklad.BonusPointsEnabled(iID) = chkUseBonusSystem.Checked
 
             End If
+
+            bUlozeno = True
 
 
         Catch ex As Exception
@@ -163,6 +173,7 @@ Partial Public Class Doklad_Paragon
         End If
 
         Ulozit()
+        If Not bUlozeno Then Exit Sub
 
         Me.Close()
     End Sub
@@ -193,6 +204,7 @@ Partial Public Class Doklad_Paragon
                     Exit Sub
                 Else
                     Ulozit()
+                    If Not bUlozeno Then Exit Sub
                     ' Once saved, the receipt is no longer a concept, so closing must not delete
                     ' it.
                     AddNewMode = False
@@ -200,6 +212,7 @@ Partial Public Class Doklad_Paragon
 
             Else
                 Ulozit()
+                If Not bUlozeno Then Exit Sub
 
             End If
 
@@ -282,6 +295,10 @@ Partial Public Class Doklad_Paragon
         If AddNewMode Then
             If MsgBox(Translator.LocalizedString(834), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Ulozit()
+                If Not bUlozeno Then
+                    Cancel = True
+                    Exit Sub
+                End If
                 AddNewMode = False
 
             Else
