@@ -9,15 +9,18 @@ Imports Core.CurrentConnection
 Partial Public Class Doklad_PohledavkaMimoIS
     Inherits Ixleza.Controls.IForm
 
+    Private bUlozitSelhalo As Boolean = False
+
     Private Sub Nacist()
         ' DoEvents lets the wait cursor paint before the blocking query.
         Application.DoEvents()
         Me.Cursor = Cursors.WaitCursor
         Core.NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.WaitCursor)
         Application.DoEvents()
+        Dim dr As SqlClient.SqlDataReader = Nothing
         Try
             Dim c As New SqlClient.SqlCommand("SELECT * from DOKLADY where ID=" & iID, Core.NETCore.Database.Connection)
-            Dim dr As SqlClient.SqlDataReader = c.ExecuteReader
+            dr = c.ExecuteReader
             ' When no row matches iID, the controls keep their current values, but attachments,
             ' notes, currencies and buttons are still set up.
             If dr.Read Then
@@ -75,6 +78,7 @@ Partial Public Class Doklad_PohledavkaMimoIS
             Set_Meny()
             Set_Tlacitka()
         Catch ex As Exception
+            If dr IsNot Nothing Then dr.Close()
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
         Application.DoEvents()
@@ -106,6 +110,7 @@ Partial Public Class Doklad_PohledavkaMimoIS
         End Try
     End Sub
     Public Sub Ulozit()
+        bUlozitSelhalo = False
         Dim c As New SqlClient.SqlCommand
         c.Connection = Core.NETCore.Database.Connection
         Try
@@ -164,8 +169,8 @@ Partial Public Class Doklad_PohledavkaMimoIS
             Core.NETCore.Doklady.Vydane.Doklad.ImportInfoOdberatel(iID, CtlPartner1.IDKontakt, Core.NETCore.Partneri.Partner.Currency(CtlPartner1.IDKontakt).ID)
 
         Catch ex As Exception
-            ' Errors are reported and not rethrown, so callers continue as if the save had
-            ' succeeded.
+            ' Errors are reported and not rethrown; bUlozitSelhalo tells callers the save failed.
+            bUlozitSelhalo = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
             Core.NETCore.Database.Close(c)
@@ -204,6 +209,7 @@ Partial Public Class Doklad_PohledavkaMimoIS
         If Me.DialogResult = System.Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If bUlozitSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -279,6 +285,7 @@ Partial Public Class Doklad_PohledavkaMimoIS
                 If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(1112), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                     If ValidateForm() Then
                         Ulozit()
+                        If bUlozitSelhalo Then Exit Sub
                         ' Clearing AddNewMode keeps the later close from deleting the saved row
                         ' and keeps a later save from renumbering it.
                         AddNewMode = False
@@ -292,6 +299,7 @@ Partial Public Class Doklad_PohledavkaMimoIS
                 If ValidateForm() Then
                     ' An existing document is saved first so the printout matches the screen.
                     Ulozit()
+                    If bUlozitSelhalo Then Exit Sub
                 Else
                     Exit Sub
                 End If
