@@ -113,11 +113,20 @@ Public Class Doklad_Storno
         Dim cmd As New SqlClient.SqlCommand
 
 
+        ' Cash documents printed on the fiscal register are refused here, before the reason is
+        ' stored.
+        If AddNewMode = True AndAlso DruhDokladu = Core.NETCore.Doklady.Vydane.Enums.Druhy.Pokladni_doklad And WritedInFiskal Then
+
+            Ixleza.Controls.UI.MsgboxTranslated("Doklad tištěný přes fiskální pokladnu již nelze stornovat. Vytvořte storno doklad.", MsgBoxStyle.Information, Nothing, "")
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+            Exit Sub
+        End If
+
         cmd.Connection = Core.NETCore.Database.Connection
         Try
 
 
-            ' The reason is written in both modes, before the checks below run.
+            ' The reason is written in both modes.
             cmd.CommandText = "UPDATE" & Chr(9) & Chr(9) & "DOKLADY SET Je_Storno_Duvod=@Duvod WHERE ID=" & CStr(iID)
             cmd.Parameters.AddWithValue("@Duvod", cb_duvodstorna.Text & "")
             cmd.ExecuteNonQuery()
@@ -128,20 +137,15 @@ Public Class Doklad_Storno
         End Try
         If AddNewMode = True Then
 
-            ' Cash documents printed on the fiscal register are refused here. The new reason has
-            ' already been stored by this point.
-            If DruhDokladu = Core.NETCore.Doklady.Vydane.Enums.Druhy.Pokladni_doklad And WritedInFiskal Then
-
-                Ixleza.Controls.UI.MsgboxTranslated("Doklad tištěný přes fiskální pokladnu již nelze stornovat. Vytvořte storno doklad.", MsgBoxStyle.Information, Nothing, "")
-                Exit Sub
-            End If
-
 
             ' Runs before Stornovat. An error here is reported, but the cancellation still
             ' continues.
             DeleteNakListy()
 
-            Stornovat(iID, cb_duvodstorna.Text)
+            If Stornovat(iID, cb_duvodstorna.Text) <> True Then
+                Me.DialogResult = Windows.Forms.DialogResult.Cancel
+                Exit Sub
+            End If
 
             ' Kind and type are read again after cancelling. Only a retail-sale cash document gets
             ' a further cash document created from it.
@@ -158,6 +162,7 @@ Public Class Doklad_Storno
     ''' </summary>
     Function Stornovat(ByVal ID As Int32, ByVal Duvod As String) As Boolean
         Dim cmd As New SqlClient.SqlCommand
+        Dim tr As SqlClient.SqlTransaction = Nothing
         Try
             cmd.Connection = Core.NETCore.Database.Connection
             ' Added once, because the same command is reused for every step.
@@ -168,6 +173,8 @@ Public Class Doklad_Storno
                 ' If this returns anything but True, no step runs, yet the document is still
                 ' recalculated.
                 If Core.NETCore.Warehouse.Vydejka.CreateItem_DeletetedList_ByDocument(ID) = True Then
+                    tr = cmd.Connection.BeginTransaction()
+                    cmd.Transaction = tr
 
                     cmd.CommandText = "EXEC sp_DOKLADY_Storno " & ID & "," & Core.CurrentConnection.mdCurrent.User.ID & ",@Duvod,1 "
                     cmd.ExecuteNonQuery()
@@ -189,6 +196,8 @@ Public Class Doklad_Storno
                 End If
             Else
                 Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress(5, 1, Translator.LocalizedString(1073))
+                tr = cmd.Connection.BeginTransaction()
+                cmd.Transaction = tr
                 ' -1 leaves these rows linked to no document.
                 cmd.CommandText = "UPDATE DOKLADY_Prijemky SET ID_Doklad=-1 WHERE ID_Doklad=" & iID
                 cmd.ExecuteNonQuery()
@@ -210,11 +219,24 @@ Public Class Doklad_Storno
                 cmd.CommandText = "EXEC sp_DOKLADY_Storno " & ID & "," & Core.CurrentConnection.mdCurrent.User.ID & ",@Duvod,5 "
                 cmd.ExecuteNonQuery()
             End If
+            If tr IsNot Nothing Then
+                tr.Commit()
+                tr = Nothing
+                cmd.Transaction = Nothing
+            End If
             'Přepočet celého dokladu (ceny atd)
             Core.NETCore.Doklady.Vydane.Doklad.PrepocetDokladu(ID)
+            Return True
 
         Catch ex As Exception
+            If tr IsNot Nothing Then
+                Try
+                    tr.Rollback()
+                Catch
+                End Try
+            End If
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Return False
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
