@@ -64,7 +64,8 @@ Partial Public Class Doklad_Storno_Hromadne
     End Sub
 
     ''' <summary>
-    ''' The order is reason, then waybills, then cancellation, then cash receipt. A failure while
+    ''' The order is reason, then cancellation, then waybills, then cash receipt. Waybills and the
+    ''' cash receipt are handled only when the cancellation succeeds. A failure while
     ''' saving the reason is reported but does not stop the remaining steps.
     ''' </summary>
     Public Sub Ulozit(ByVal ID As Integer)
@@ -82,8 +83,8 @@ Partial Public Class Doklad_Storno_Hromadne
             Core.NETCore.Database.Close(sqlcomd)
         End Try
 
+        If Not Stornovat(ID, cb_duvodstorna.Text) Then Exit Sub
         DeleteNakListy(ID)
-        Stornovat(ID, cb_duvodstorna.Text)
 
         ' VB's And evaluates both calls. A cash receipt is created only for Druh 6 with Typ 2.
         If Core.NETCore.Doklady.UniversalController.Druh(ID) = 6 And Core.NETCore.Doklady.UniversalController.Typ(ID) = 2 Then
@@ -143,6 +144,8 @@ Partial Public Class Doklad_Storno_Hromadne
                 sqlComd.ExecuteNonQuery()
             End If
 
+
+            Stornovat = True
 
             ' This shares the Try with the steps above, so an exception in any of them skips the
             ' recalculation.
