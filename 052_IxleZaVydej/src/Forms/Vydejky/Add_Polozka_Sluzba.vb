@@ -22,6 +22,7 @@ Public Class Add_Polozka_Sluzba
 	Private iIDMenaCizi As Integer = -1
 	Private iIDMena As Integer = -1
 	Private iIDKontakt As Integer = -1
+	Private iUlozeno As Boolean = False
 #End Region
 
 #Region "Constructors"
@@ -135,6 +136,7 @@ Public Class Add_Polozka_Sluzba
 		Dim cmd As New SqlCommand
 
 		cmd.Connection = NETCore.Database.Connection
+		iUlozeno = False
 		Try
             cmd.CommandText = "UPDATE		DOKLADY_Polozky SET				" & _
                             "ID_Prijemka=" & iIDVydejka & ", 					" & _
@@ -148,14 +150,14 @@ Public Class Add_Polozka_Sluzba
             ' into the SQL.
             cmd.Parameters.AddWithValue("@Poznamka", Strings.Left(TxtPoznamka.Text, 80))
             cmd.ExecuteNonQuery()
+			' Prices are saved only after the UPDATE above succeeded.
+			CtlCeny1.Ulozit(iID, chkMinusem.Checked, 0)
+			iUlozeno = True
 
 		Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
 		Finally
-			' Prices are saved in Finally, so they are written whether or not the UPDATE above
-			' succeeded.
 			NETCore.Database.Close(cmd)
-			CtlCeny1.Ulozit(iID, chkMinusem.Checked, 0)
 		End Try
 	End Sub
 
@@ -203,6 +205,7 @@ Public Class Add_Polozka_Sluzba
 		If Me.DialogResult = Windows.Forms.DialogResult.OK Then
 			If ValidateForm() Then
 				Ulozit()
+				If Not iUlozeno Then e.Cancel = True
 			Else
 				e.Cancel = True
 			End If
