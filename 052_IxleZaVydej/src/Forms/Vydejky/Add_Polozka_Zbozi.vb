@@ -19,6 +19,8 @@ Public Class Add_Polozka_Zbozi
     Private iReadOnly As Boolean = False
     Private iReadOnlyMsg As String = ""
     Private OriginValue As Double = 0
+    Private iPrijmuto As Boolean = False
+    Private iUlozitChyba As Boolean = False
 
     Public Sub New(ByVal ID As Integer, ByVal IDVydejka As Integer, ByVal IDMena As Integer, ByVal IDKontakt As Integer, _
                    ByVal IDPrijemce As Integer, ByVal AddNewMode As Boolean, ByVal isReadOnly As Boolean, _
@@ -62,13 +64,13 @@ Public Class Add_Polozka_Zbozi
             chkVzdyPravidlem.Enabled = False
         Else
             CtlCeny1.Enabled = True
-            InfoLabel1.ResetInfoText()
+            If Not iPrijmuto Then InfoLabel1.ResetInfoText()
 
             BtnOK.Enabled = True
             BtnRetry.Enabled = True
             BtnPredkontace.Enabled = True
             BtnCleneniDPH.Enabled = True
-            nmCenaNakupni.Enabled = True
+            If Not iPrijmuto Then nmCenaNakupni.Enabled = True
             btnNacenitRC.Enabled = True
             cboRefCena.Enabled = True
             chkVzdyPravidlem.Enabled = True
@@ -127,6 +129,7 @@ Public Class Add_Polozka_Zbozi
                 ' A line already received into stock keeps its product, receipt flag and purchase
                 ' price locked.
                 If Val(dr("PrijmutoNaSklad") & "") = 1 Then
+                    iPrijmuto = True
                     CtlProductGroup1.isReadOnly = True
                     InfoLabel1.SetInfoText(Translator.LocalizedString(1162), Me.Height) 'nelze editovat
                     chkMinusem.Enabled = False
@@ -157,6 +160,7 @@ Public Class Add_Polozka_Zbozi
 
     Private Sub Ulozit()
         Dim CN As New SqlClient.SqlCommand
+        iUlozitChyba = False
         Try
             CtlCeny1.Ulozit(iID, chkMinusem.Checked, nmCenaNakupni.Value)
 
@@ -186,6 +190,7 @@ Public Class Add_Polozka_Zbozi
             End If
 
         Catch ex As Exception
+            iUlozitChyba = True
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         Finally
             Core.NETCore.Database.Close(CN)
@@ -255,6 +260,7 @@ Public Class Add_Polozka_Zbozi
         If Me.DialogResult = Windows.Forms.DialogResult.OK Or Me.DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() Then
                 Ulozit()
+                If iUlozitChyba Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -365,12 +371,13 @@ Public Class Add_Polozka_Zbozi
     End Sub
     Private Sub txeZakukaDo_EditorButtonClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles txeZakukaDo.EditorButtonClick
         If e.Button.Key = "Set" Then
-            Dim fr As New Zaruka(iID)
-            ' Reload only when the warranty dialog confirms, so a cancelled edit keeps the
-            ' displayed date.
-            If fr.ShowDialog = DialogResult.OK Then
-                Set_Zaruka()
-            End If
+            Using fr As New Zaruka(iID)
+                ' Reload only when the warranty dialog confirms, so a cancelled edit keeps the
+                ' displayed date.
+                If fr.ShowDialog = DialogResult.OK Then
+                    Set_Zaruka()
+                End If
+            End Using
         End If
 
 
