@@ -17,6 +17,7 @@ Public Class Add_Polozka_text
   Dim iIDKontakt As Integer = -1
   Dim iReadOnly As Boolean = False
   Dim iReadOnlyMsg As String = ""
+  Dim iUlozitChyba As Boolean = False
 
   Public Sub New(ByVal ID As Integer, ByVal IDVydejka As Integer, ByVal IDMena As Integer, ByVal IDKontakt As Integer, ByVal AddNewMode As Boolean, ByVal isReadOnly As Boolean, ByVal isReadOnlyMsg As String, ByVal InterniVydejka As Boolean, ByVal IDMenaCizi As Integer, ByVal Kurz As Double)
 
@@ -123,6 +124,7 @@ Public Class Add_Polozka_text
   Private Sub Ulozit()
     Dim Cmd As New SqlClient.SqlCommand
     Cmd.Connection = Core.NETCore.Database.Connection
+    iUlozitChyba = False
 
     Try
       Cmd.CommandText = "UPDATE" & vbTab & vbTab & "DOKLADY_Polozky SET" & vbTab & vbTab & vbTab & vbTab & _
@@ -140,14 +142,14 @@ Public Class Add_Polozka_text
       Cmd.Parameters.AddWithValue("@ID", iID)
       Cmd.ExecuteNonQuery()
 
+      ' Prices and the minus flag are saved only after the UPDATE above succeeds.
+      CtlCeny1.Ulozit(iID, chkMinusem.Checked, 0)
+
     Catch Ex As Exception
+      iUlozitChyba = True
       Core.NETCore.UI.ErrorHandler.HandleErr(Ex, Reflection.MethodBase.GetCurrentMethod)
     Finally
       Core.NETCore.Database.Close(Cmd)
-
-      ' This is in Finally, so prices and the minus flag are saved even when the UPDATE above
-      ' throws.
-      CtlCeny1.Ulozit(iID, chkMinusem.Checked, 0)
 
 
     End Try
@@ -208,6 +210,7 @@ Public Class Add_Polozka_text
     If DialogResult = Windows.Forms.DialogResult.OK Then
       If ValidateForm Then
         Ulozit()
+        If iUlozitChyba Then e.Cancel = True
       Else
         e.Cancel = True
       End If
@@ -235,6 +238,7 @@ Public Class Add_Polozka_text
     If AddNewMode Then
       If UI.MsgboxTranslated(846, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
         Ulozit()
+        If iUlozitChyba Then Exit Sub
         ' The line is now stored, so clearing the flag stops a later cancel from deleting it.
         AddNewMode = False
       Else
@@ -252,6 +256,7 @@ Public Class Add_Polozka_text
     If AddNewMode Then
       If UI.MsgboxTranslated(847, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
         Ulozit()
+        If iUlozitChyba Then Exit Sub
         AddNewMode = False
       Else
         Exit Sub
