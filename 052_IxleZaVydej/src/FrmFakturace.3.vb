@@ -115,7 +115,7 @@ Partial Public Class FrmFakturace
                     LvItem = New UltraListViewItem(CStr(SDR("ID")))
                     lstItems.Items.Add(LvItem)
                     LvItem.Value = Trim(SDR("ProductCode") & "")
-                    LvItem.CheckState = Parent.Cells("Vydat").Value
+                    LvItem.CheckState = Child.Cells("Vydat").Value
 
 
                     LvItem.SubItems("kod_skupiny").Value = SDR("GroupCode")
@@ -154,17 +154,17 @@ Partial Public Class FrmFakturace
     ''' the info label.
     ''' </summary>
     Private Sub GetFakturaceInfo()
+        Dim scmd As SqlCommand = Nothing
         Try
-            ' The bounds are strict and use the server date at 00:00:01 and 23:59:59. A document
-            ' stamped exactly on either bound is not counted. The literal is day.month.year, so
+            ' The bounds run from the server date at 00:00:00 inclusive to 00:00:00 of the next
+            ' day exclusive, so the whole day is counted. The literal is day.month.year, so
             ' the connection must read dates in that order.
-            Dim scmd As New SqlCommand("SELECT count(*) as CID from  (SELECT * FROM (SELECT * FROM DOKLADY with (nolock) WHERE ID_DruhDokladu=" & 1 & " OR ID_DruhDokladu=" & 6 & ") DOKLADY WHERE " & _
-                                         "         Datum>'" & Format(Core.DateTime.ServerDateTime.ServerDate, "dd.MM.yyyy 00:00:01") & "' AND " & _
-                                         "               Datum<'" & Format(Core.DateTime.ServerDateTime.ServerDate, "dd.MM.yyyy 23:59:59") & "' AND " & _
+            scmd = New SqlCommand("SELECT count(*) as CID from  (SELECT * FROM (SELECT * FROM DOKLADY with (nolock) WHERE ID_DruhDokladu=" & 1 & " OR ID_DruhDokladu=" & 6 & ") DOKLADY WHERE " & _
+                                         "         Datum>='" & Format(Core.DateTime.ServerDateTime.ServerDate, "dd.MM.yyyy 00:00:00") & "' AND " & _
+                                         "               Datum<'" & Format(DateAdd(DateInterval.Day, 1, Core.DateTime.ServerDateTime.ServerDate), "dd.MM.yyyy 00:00:00") & "' AND " & _
                                          "               ID_Kontakt=" & iIDPartner & " AND ID_TypDokladu=" & 2 & ") DTBL ", Database.Connection)
             ' Appending "" lets Val return 0 when the scalar is Nothing.
             Dim PocetFakturDnes As Integer = Val(scmd.ExecuteScalar & "")
-            Database.Close(scmd)
             If PocetFakturDnes > 0 Then
                 InfoLabel1.InfoType = Core.InfoLabel.InfoLabelType.InfoText
                 InfoLabel1.SetInfoText(Translator.LocalizedString(907) & " " & CStr(PocetFakturDnes) & " " & Translator.LocalizedString(908), 0)
@@ -173,6 +173,8 @@ Partial Public Class FrmFakturace
             End If
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        Finally
+            If scmd IsNot Nothing Then Database.Close(scmd)
         End Try
     End Sub
 
@@ -256,11 +258,11 @@ Partial Public Class FrmFakturace
                 End If
             End If
 
-            If PovolitZaporneParagony = False And PovolitZaporneFaktury = False Then
+            If PovolitZaporneParagony = False And PovolitZaporneFaktury = False And Database.cSysnum(lblCelkemBezDPH.Text) < 0 Then
                 InfoLabel1.InfoType = Core.InfoLabel.InfoLabelType.InfoText
                 InfoLabel1.SetInfoText("Fakturu ani paragon nelze vystavit pokud je celková částka záporná.", 0)
             Else
-                InfoLabel1.ResetInfoText()
+                GetFakturaceInfo()
             End If
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
