@@ -167,6 +167,12 @@ Partial Public Class FrmFakturace
 
                     End If
                 End If
+
+                If lIDDoklad < 1 Then
+                    MainForm.GetNew.RaiseProgress()
+                    EnableCtrl()
+                    Exit Sub
+                End If
             Else
                 ' Lists only this partner's documents, with a date range covering the last two
                 ' days. A result below 1 means nothing was picked.
@@ -235,6 +241,8 @@ Partial Public Class FrmFakturace
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            MainForm.GetNew.RaiseProgress()
+            EnableCtrl()
         Finally
             Database.Close(objReader, objCommand)
         End Try
