@@ -91,7 +91,7 @@ Public Class FrmFakturace_Automaticka
                 & "							OBJEDNAVKY.cid as PocetEP,    							DTBL2.PocetDL, 							DTBL2.Poznamka, 							DTBL2.Castka FROM (  " _
                 & "SELECT      ID,            convert(nvarchar(10),isnull(ID_Dodavatel,-1)) + '_' + convert(nvarchar(10),isnull(ID_Prijemce,-1)) + '_' + convert(nvarchar(10),isnull(ID_Doprava,-1)) + '_' + convert(nvarchar(10),isnull(ID_FormaUhrady,-1)) as Klic ,            " _
                 & "isnull(ID_Dodavatel,-1) as ID_Dodavatel,            isnull(ID_Prijemce,-1) as ID_Prijemce,            isnull(ID_Doprava,-1) as ID_Doprava ,            isnull(ID_FormaUhrady,-1) as ID_FormaUhrady,            " _
-                & "Nazev,            ADR_Prijemce,            Doprava,            FormaUhrady,            Count(IDPrijemka) as Pocet,            Sum(DOKLADY_Pocet.cid) as PocetDL ,            Poznamka,            sum(Castka) as Castka            " _
+                & "Nazev,            ADR_Prijemce,            Doprava,            FormaUhrady,            Count(IDPrijemka) as Pocet,            Max(DOKLADY_Pocet.cid) as PocetDL ,            Poznamka,            sum(Castka) as Castka            " _
                 & "FROM       (SELECT      SYSTEM_Kontakty.ID,                                    v_KONTAKTY_Nazev.Nazev,                                    DOPRAVA_CIS_SkupinyDoprav.NazevDopravy as Doprava,                        " _
                 & "DOKLADY_Prijemky.ID as IDPrijemka,                        isnull(Prijemce.Ulice,'') + ', ' + isnull(Prijemce.PSC,'') + ', ' + isnull(Prijemce.Mesto,'') as ADR_Prijemce,                        " _
                 & "DOKLADY_Prijemky.ID_Dodavatel ,                        DOKLADY_Prijemky.ID_Prijemce ,                        DOKLADY_Prijemky.ID_Doprava ,                        DOKLADY_Prijemky.ID_FormaUhrady ,                        " _
@@ -322,9 +322,9 @@ Public Class FrmFakturace_Automaticka
             ' picked up. For integer IDs, "<1 and >-2" selects 0 and -1, the same as "in (0,-1)"
             ' in the grid queries.
             Commander.CommandText = "SELECT     *   FROM       DOKLADY_Prijemky WHERE      DOKLADY_Prijemky.ID_Dodavatel=@IDKontakt" _
-                & " AND            DOKLADY_Prijemky.ID_Prijemce=@IDPrijemce" _
-                & "  AND            DOKLADY_Prijemky.ID_Doprava=@IDDoprava" _
-                & "  AND            DOKLADY_Prijemky.ID_FormaUhrady=@IDFormaUhrady" _
+                & " AND            isnull(DOKLADY_Prijemky.ID_Prijemce,-1)=@IDPrijemce" _
+                & "  AND            isnull(DOKLADY_Prijemky.ID_Doprava,-1)=@IDDoprava" _
+                & "  AND            isnull(DOKLADY_Prijemky.ID_FormaUhrady,-1)=@IDFormaUhrady" _
                 & "  AND            DOKLADY_Prijemky.ID_Sklad=@IDSklad" _
                 & " AND            DOKLADY_Prijemky.ID_Typ=" & Core.NETCore.Doklady.Prijate.Enums.Druhy.Vydejka _
                 & " AND            DOKLADY_Prijemky.Datum>=@DatumOd" _
@@ -347,8 +347,7 @@ Public Class FrmFakturace_Automaticka
 
             While Reader.Read
                 ' The invoice header is created from the first note only; later notes are added to
-                ' it. If no note matches, no header is created and IDDokladHlavicka stays -1 for
-                ' the steps below.
+                ' it. If no note matches, no header is created and the steps below are skipped.
                 If IDDokladHlavicka = -1 Then
  
                     Dim op As New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions
@@ -386,6 +385,7 @@ Public Class FrmFakturace_Automaticka
             ' The reader is closed before the follow-up calls, because an open SqlDataReader
             ' blocks other commands on the same connection unless MARS is enabled.
             Reader.Close()
+            If IDDokladHlavicka = -1 Then Exit Sub
             Core.NETCore.UserInterface.UI.MultitaskChange(IDKontakt.ToString, 10)
 
             ' Totals are recalculated after the notes are attached, and again after the automatic
@@ -469,10 +469,10 @@ Public Class FrmFakturace_Automaticka
                 ' chkZvolitTiskarnu is off.
                 Tiskport = IIf(chkZvolitTiskarnu.Checked, cboTiskarna.SelectedItem.DataValue, ps.Printer)
                 Dim TiskNasobnost As Integer = 1
-                ' With payment type 5 and alonze checked, the plain invoice is not printed here.
-                ' The invoice with alonze is printed further down, and that step runs only for a
-                ' classic invoice with IDDoprava > 0.
-                If Core.NETCore.Doklady.Prijate.Doklad.IDPaymentType(IDDokladHlavicka) = 5 And ChkAlonze.Checked = True Then
+                ' With payment type 5, alonze checked and a classic invoice, the plain invoice is
+                ' not printed here. The invoice with alonze is printed further down, and that step
+                ' runs only for a classic invoice with IDDoprava > 0.
+                If Core.NETCore.Doklady.Prijate.Doklad.IDPaymentType(IDDokladHlavicka) = 5 And ChkAlonze.Checked = True And CInt(CboDruhDokladu.SelectedItem.DataValue) = Core.NETCore.Doklady.Vydane.Enums.Druhy.Klasicka Then
                     TiskNasobnost = 0
                 Else
                     TiskNasobnost = ps.Copies
@@ -702,9 +702,6 @@ Dokonceni:
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
             Core.NETCore.Database.Close(Reader, Commander)
-            ' Runs on every exit, including Exit Sub and errors, so the progress window is hidden
-            ' after each group.
-            Core.NETCore.UserInterface.UI.MultitaskHide()
         End Try
     End Sub
 
@@ -731,15 +728,17 @@ Dokonceni:
         ' All selected groups are registered before any invoice runs, keyed by the same customer
         ' ID that Fakturovat passes to MultitaskChange.
         For n = 0 To Grd.Selected.Rows.Count - 1
+            If Grd.Selected.Rows(n).Band.Index <> 0 Then Continue For
             Core.NETCore.UserInterface.UI.Multitask.Add(CStr(Grd.Selected.Rows(n).Cells("ID").Value), Translator.LocalizedString(954) & " ", CStr(Grd.Selected.Rows(n).Cells("Nazev").Value))
         Next
 
         Dim i2 As Integer
         For i2 = 0 To Grd.Selected.Rows.Count - 1
+            If Grd.Selected.Rows(i2).Band.Index <> 0 Then Continue For
             LblInfoCelkove.Text = Translator.LocalizedString(954) & " " & Grd.Selected.Rows(i2).Cells("Nazev").Value & " (" & Translator.LocalizedString(955) & " " & (i2 + 1) & " z " & Grd.Selected.Rows.Count & ")"
             System.Windows.Forms.Application.DoEvents()
 
-            ' Selected rows must be band-0 group rows, because child rows have no ID_Prijemce,
+            ' Only band-0 group rows are invoiced, because child rows have no ID_Prijemce,
             ' ID_Doprava or ID_FormaUhrady cell. Column ID of a group row is the customer's
             ' contact ID.
             Fakturovat(Grd.Selected.Rows(i2).Cells("ID").Value, Grd.Selected.Rows(i2).Cells("ID_Prijemce").Value, Grd.Selected.Rows(i2).Cells("ID_Doprava").Value, Grd.Selected.Rows(i2).Cells("ID_FormaUhrady").Value)
@@ -858,7 +857,7 @@ Dokonceni:
             myReader.Close()
 
             For i = 0 To Radek.ChildBands(0).Rows.Count - 1
-                If Len(Trim(Radek.ChildBands(0).Rows(i).Cells("Poznamka").Value & "")) > 0 Then
+                If Val(Radek.ChildBands(0).Rows(i).Cells("ID").Value & "") = IDPrijemka AndAlso Len(Trim(Radek.ChildBands(0).Rows(i).Cells("Poznamka").Value & "")) > 0 Then
                     With Me.LstValidate.Items.Add(System.Guid.NewGuid.ToString)
                         .Appearance = Me.APInfo
                         .Value = Translator.LocalizedString(964)
