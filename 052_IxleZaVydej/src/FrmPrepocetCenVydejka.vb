@@ -90,7 +90,7 @@ Public Class FrmPrepocetCenVydejka
     Private Sub UpdatePolozkaVydejky(ByVal IDPolozka As Int32, ByVal Ceny As Ceny)
         Dim sqlCommand As New Data.SqlClient.SqlCommand
 
-        ' Any failure here is swallowed, so the caller's loop continues with the next item.
+        ' Any failure here is reported, and the caller's loop continues with the next item.
         Try
             ' The _Cizi columns receive the same values as the home-currency columns.
             sqlCommand.CommandText = "UPDATE     DOKLADY_Polozky SET " & _
@@ -109,6 +109,7 @@ Public Class FrmPrepocetCenVydejka
             sqlCommand.Connection = NETCore.Database.Connection
             sqlCommand.ExecuteNonQuery()
         Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             NETCore.Database.Close(sqlCommand)
 
