@@ -131,7 +131,7 @@ Partial Class H_Tisk_Doklady
         Me.lstVydejky.Size = New System.Drawing.Size(531, 161)
         UltraListViewSubItemColumn1.Key = "Stav"
         UltraListViewSubItemColumn1.Text = "Stav"
-        UltraListViewSubItemColumn1.VisiblePositionInDetailsView = 2
+        UltraListViewSubItemColumn1.VisiblePositionInDetailsView = 3
         UltraListViewSubItemColumn2.Key = "Datum"
         UltraListViewSubItemColumn2.Text = "Dat. vystavení"
         UltraListViewSubItemColumn2.VisiblePositionInDetailsView = 1
