@@ -293,9 +293,9 @@ Public Class H_Tisk_Doklady
         att.Append(attachmentPdf)
         att.Append(attachmentEDI)
         att.Append(attachmentItems)
-        ' This drops the trailing ';'. If no attachment was appended, Length is 0 and Remove
-        ' throws.
-        att.Remove(att.Length - 1, 1)
+        ' This drops the trailing ';'. If no attachment was appended, Length is 0 and nothing
+        ' is removed.
+        If att.Length > 0 Then att.Remove(att.Length - 1, 1)
 
         Dim ok As Boolean = Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting,
                                                                       txtEmailAdress.Text,
@@ -382,6 +382,9 @@ Public Class H_Tisk_Doklady
     ''' </summary>
     Private Sub bg_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bg.RunWorkerCompleted
         SetLayout(StavTisku.Dokonceno)
+        If e.Error IsNot Nothing Then
+            Ixleza.Controls.UI.MsgboxTranslated(e.Error.Message, MsgBoxStyle.Exclamation, Nothing, "")
+        End If
     End Sub
 
     Private Sub bg_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bg.DoWork
