@@ -132,6 +132,7 @@ Public Class PCLDoklady
             Return ID
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Return -1
         Finally
             ' Runs on every path, including cancel and errors. The check covers a constructor
             ' that threw before frm was assigned.
@@ -229,11 +230,15 @@ Public Class PCLDoklady
 
         Dim Positions As Doklad_Storno
         Positions = New Doklad_Storno(ID, True)
-        If Positions.ShowDialog <> Windows.Forms.DialogResult.OK Then
-            Return False
-        Else
-            Return True
-        End If
+        Try
+            If Positions.ShowDialog <> Windows.Forms.DialogResult.OK Then
+                Return False
+            Else
+                Return True
+            End If
+        Finally
+            Positions.Dispose()
+        End Try
     End Function
 
     Public Overrides Sub ShowUISellItems(ByVal IDPartner As Integer)
@@ -258,30 +263,33 @@ Public Class PCLDoklady
     ''' the arguments passed to frmPrehledProdeje.
     ''' </summary>
     Public Overrides Function ShowUIGetSelltem(ByVal IDPartner As Integer) As Integer
-        Dim frm As New frmPrehledProdeje(IDPartner, True)
-        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Return CType(frm, frmPrehledProdeje).IDSelectedItem
-        Else
-            Return -1
-        End If
+        Using frm As New frmPrehledProdeje(IDPartner, True)
+            If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Return CType(frm, frmPrehledProdeje).IDSelectedItem
+            Else
+                Return -1
+            End If
+        End Using
     End Function
 
     Public Overrides Function ShowUIGetSelltem(ByVal IDPartner As Integer, ByVal IDSkupina As Integer) As Integer
-        Dim frm As New frmPrehledProdeje(IDPartner, IDSkupina, True)
-        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Return CType(frm, frmPrehledProdeje).IDSelectedItem
-        Else
-            Return -1
-        End If
+        Using frm As New frmPrehledProdeje(IDPartner, IDSkupina, True)
+            If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Return CType(frm, frmPrehledProdeje).IDSelectedItem
+            Else
+                Return -1
+            End If
+        End Using
     End Function
 
     Public Overrides Function ShowUIGetSelltem(ByVal IDPartner As Integer, ByVal IDSkupina As Integer, ByVal JenNevracene As Boolean) As Integer
-        Dim frm As New frmPrehledProdeje(IDPartner, IDSkupina, True, JenNevracene)
-        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Return CType(frm, frmPrehledProdeje).IDSelectedItem
-        Else
-            Return -1
-        End If
+        Using frm As New frmPrehledProdeje(IDPartner, IDSkupina, True, JenNevracene)
+            If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Return CType(frm, frmPrehledProdeje).IDSelectedItem
+            Else
+                Return -1
+            End If
+        End Using
     End Function
 
 End Class
