@@ -102,11 +102,12 @@ Public Class Rozpis_DPH
     'Metoda Pro Naètení Položek Rozpisu DPH
     Public Sub Nacist(ByVal IDDoklad As Integer)
         ' An ID of -1 loads nothing, and the combos keep their defaults.
+        Loaded = False
         Me.iIDDoklad = IDDoklad
 
         If iIDDoklad <> -1 Then
-            ' On the first call Loaded is still False, so this only fills the combo and does not
-            ' save.
+            ' Loaded was cleared above, so this only fills the combo and does not save the
+            ' previous document's settings into this one.
             Me.TypCeny = Core.NETCore.Doklady.Vydane.Doklad.TypCeny(iIDDoklad)
             'Naètení Cen
             Nacist()
@@ -413,14 +414,15 @@ Public Class Rozpis_DPH
 
     'Metoda pro zpracování uìdalosti na tlaèítku - ZmìnitKurz
     Private Sub UltraButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UltraButton1.Click
-        Dim childForm As New frmZmenaKurzu(iIDDoklad)
-        If childForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' The form is reloaded only after OK, and the event sends the rate with the zero-to-1
-            ' substitution applied.
-            Nacist()
-            'Pøi zmìnì kurzu státní nebo cizí mìna
-            RaiseEvent OnCurrencyChange(iIDMena, iIDMenaCizi, iKurz)
-        End If
+        Using childForm As New frmZmenaKurzu(iIDDoklad)
+            If childForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ' The form is reloaded only after OK, and the event sends the rate with the zero-to-1
+                ' substitution applied.
+                Nacist()
+                'Pøi zmìnì kurzu státní nebo cizí mìna
+                RaiseEvent OnCurrencyChange(iIDMena, iIDMenaCizi, iKurz)
+            End If
+        End Using
 
     End Sub
 End Class
