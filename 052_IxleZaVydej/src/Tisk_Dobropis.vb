@@ -403,7 +403,7 @@ Public Class Tisk_Dobropis
 
                 ' Unselected attachments stay "", so the list can contain empty entries, e.g.
                 ' "x.pdf;;" when only the PDF is sent.
-                Dim OdeslanoEmailem As Boolean = Core.NETCore.Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting, Me.txtEmailAdress.Text, SettingForPrint.Subject(Me.PrintGroup), SettingForPrint.EmailBody(Me.PrintGroup), Attachment & ";" & AttachmentEDI & ";" & AttachmentItems, False)
+                Dim OdeslanoEmailem As Boolean = Core.NETCore.Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting, Me.txtEmailAdress.Text, SettingForPrint.Subject(Me.PrintGroup), Me.txtEmailObsah.Text, Attachment & ";" & AttachmentEDI & ";" & AttachmentItems, False)
                 ' This overwrites the flag with the result of this send only.
                 Core.NETCore.Doklady.Vydane.Doklad.SentByEmail(Me.iIDDoklad) = OdeslanoEmailem
 
