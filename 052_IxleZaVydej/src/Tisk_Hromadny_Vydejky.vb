@@ -111,6 +111,9 @@ Public Class Tisk_Hromadny_Vydejky
                 Me.BtnNahled.Enabled = False
                 Me.BtnStorno.Enabled = False
                 Me.BtnZrusitTisk.Enabled = True
+                Me.CboDokument.Enabled = False
+                Me.CboTiskarna.Enabled = False
+                Me.nm_Kopie.Enabled = False
 
 
             Case StavTisku.PoNacteni
@@ -157,6 +160,7 @@ Public Class Tisk_Hromadny_Vydejky
             Case StavTisku.OdesilaniEmailu
                 Me.pbStavTisku.Visible = True
                 Me.lbStav.Visible = True
+                Me.BtnOdeslatEmail.Enabled = False
         End Select
 
         Me.lstVydejky.Refresh()
@@ -236,9 +240,10 @@ Public Class Tisk_Hromadny_Vydejky
         Attachement.Append(AttachementPDF)
         Attachement.Append(AttachementEDI)
         Attachement.Append(AttachementExportItems)
-        ' This drops the trailing ";". It needs at least one attachment type chosen, because an
-        ' empty builder makes Remove throw.
-        Attachement.Remove(Attachement.Length - 1, 1)
+        ' This drops the trailing ";" when at least one attachment was added.
+        If Attachement.Length > 0 Then
+            Attachement.Remove(Attachement.Length - 1, 1)
+        End If
 
 
         Core.NETCore.Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting, Me.txtEmailAdress.Text, Core.Setting.SettingForPrint.Subject(PrintGroup), Core.Setting.SettingForPrint.EmailBody(PrintGroup), Attachement.ToString, False)
