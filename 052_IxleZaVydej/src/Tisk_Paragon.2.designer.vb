@@ -507,7 +507,7 @@ Partial Class Tisk_Paragon
         Me.chkPrintSimpleInvoiceAsInvoice.Name = "chkPrintSimpleInvoiceAsInvoice"
         Me.chkPrintSimpleInvoiceAsInvoice.Size = New System.Drawing.Size(209, 20)
         Me.chkPrintSimpleInvoiceAsInvoice.TabIndex = 379
-        Me.chkPrintSimpleInvoiceAsInvoice.Tag = "<LS:130#>"
+        Me.chkPrintSimpleInvoiceAsInvoice.Tag = ""
         Me.chkPrintSimpleInvoiceAsInvoice.Text = "Tisknout jako fakturu"
         '
         'MenuSplitterH4
