@@ -96,20 +96,20 @@ Partial Public Class Tisk_Paragon
             ' Unchecked means a normal preview with the report and printer chosen in the combos;
             ' otherwise the preview goes through the fiscal register.
             Select Case chkPrintViaFM.Checked
-                Case 0
+                Case False
                     NahledTisk(CboDokument.SelectedItem.DataValue, iIDDoklad, "", "", "", "", CboTiskarna.SelectedItem.DisplayText, Core.Printing.Enums.QryType.AlwaysPrint, "Paragon " & Core.NETCore.Doklady.Vydane.Doklad.CisloDokladu(iIDDoklad))
 
-                Case 1
+                Case True
                     ' A receipt not yet written in the register previews as a new receipt, and one
                     ' already written previews as a copy.
                     Select Case ParagonWritedInFiskal
-                        Case 0
+                        Case False
                             ' Only FM520 is handled, so any other FiskalType shows no preview.
                             Select Case FI.FiskalType
                                 Case FiskalType.FM520
                                     PreviewParagonOnFiskal_FM520(iIDDoklad, chkFillRecHeader.Checked, chkPrintName2.Checked)
                             End Select
-                        Case 1
+                        Case True
                             'Kopie paragonu
                             Select Case FI.FiskalType
                                 Case FiskalType.FM520
@@ -202,12 +202,12 @@ Partial Public Class Tisk_Paragon
             Select Case chkPrintViaFM.Checked
                 ' Printing through the register ignores the report and printer combos and the
                 ' do-not-print option, so they are enabled only while the switch is off.
-                Case 0
+                Case False
                     CboDokument.Enabled = True
                     CboTiskarna.Enabled = True
                     btnFMConfig.Visible = False
                     chkDontPrintDokument.Enabled = True
-                Case 1
+                Case True
                     CboDokument.Enabled = False
                     CboTiskarna.Enabled = False
                     btnFMConfig.Visible = True
@@ -273,9 +273,14 @@ Partial Public Class Tisk_Paragon
 
         Else
             'pokud je zvolen rozvoz tak budeme jen ulozeny
+            If cboRidic.SelectedItem Is Nothing Then
+                Ixleza.Controls.UI.MsgboxTranslated("Není vybrán řidič.", MsgBoxStyle.Information)
+                Me.DialogResult = Windows.Forms.DialogResult.None
+                Exit Sub
+            End If
             Core.NETCore.Doklady.Vydane.Doklad.Rozvoz(iIDDoklad) = True
-            ' A driver must be selected. With no selection, SelectedItem is Nothing and this line
-            ' throws, and the dialog stays open.
+            ' A driver must be selected. With no selection, the check above keeps the dialog
+            ' open.
             Core.NETCore.Doklady.Vydane.Doklad.RozvozIDRidic(iIDDoklad) = cboRidic.SelectedItem.DataValue
 
 
@@ -319,8 +324,9 @@ Partial Public Class Tisk_Paragon
     Private Sub btnFiskalConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFMConfig.Click
         ' Opens the FM520 settings modally. The button is visible only while printing through the
         ' register is on.
-        Dim FM As New Ixleza.FiskalniModul.FM520_Ovladani
-        FM.ShowDialog()
+        Using FM As New Ixleza.FiskalniModul.FM520_Ovladani
+            FM.ShowDialog()
+        End Using
 
     End Sub
 End Class
