@@ -99,6 +99,7 @@ Public Class Tisk_PrijmovyDoklad
     End Sub
 
     Private Sub BtnSeting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSeting.Click
+        If CboDokument.SelectedItem Is Nothing Then Exit Sub
         EditReportSeting(CboDokument.SelectedItem.DataValue)
     End Sub
 
