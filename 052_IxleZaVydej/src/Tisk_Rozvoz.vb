@@ -99,7 +99,7 @@ Public Class Tisk_Rozvoz : Inherits Ixleza.Controls.IForm
         ' Preview errors are shown in a message box and leave the dialog open.
         Try
             Dim idTisk As Integer = Me.vazebni_tabulka.DejIdTisk()
-            Core.Printing.Print.NahledTisk(Me.CboDokument.SelectedItem.DataValue, idTisk.ToString, "", "", "", "", Me.CboTiskarna.SelectedItem.DisplayText, Core.Printing.Enums.QryType.faVydejka, "Prikaz k jizde")
+            Core.Printing.Print.NahledTisk(Me.CboDokument.SelectedItem.DataValue, idTisk.ToString, "", "", "", "", Me.CboTiskarna.SelectedItem.DisplayText, Core.Printing.Enums.QryType.Rozvoz_Transfer, "Prikaz k jizde")
         Catch
             MsgBox(Err.Description)
         End Try
