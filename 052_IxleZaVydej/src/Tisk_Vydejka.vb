@@ -190,6 +190,7 @@ Public Class Tisk_Vydejka
                     Core.NakladoveListy.NakladovyList.EANDynamic(iIDNakladovyList) = Trim(frm.BarCode & "")
                 End If
                 frm.Close()
+                frm.Dispose()
                 frm = Nothing
             End If
 
@@ -201,6 +202,7 @@ Public Class Tisk_Vydejka
             If PrintEmailAttachment1.SendPDF Or PrintEmailAttachment1.SendEDI Or PrintEmailAttachment1.SendItems Or PrintEmailAttachment1.SendApsi Then
                 Dim PrilohaODB As String = ""
                 Dim PrilohaODB_EDO As String = ""
+                Dim PrilohaODB_Apsi As String = ""
                 Dim PrilohaODB_Polozky As String = ""
                 If PrintEmailAttachment1.SendPDF Then
                     PrilohaODB = Core.Printing.Print.CreatePDF(CboDokument.SelectedItem.DataValue, Val(iIDDoklad), "", "", "", "", Core.Printing.Enums.QryType.Vydejka, "Výdejka " & Warehouse.Vydejka.Cislo(iIDDoklad) & " ")
@@ -209,7 +211,7 @@ Public Class Tisk_Vydejka
                     PrilohaODB_EDO = IxleZa.EDI.Export.IxlezaNET.DodaciListy.ExportToIxlezaXML(iIDDoklad, True)
                 End If
                 If PrintEmailAttachment1.SendApsi Then
-                    PrilohaODB_EDO = IxleZa.EDI.Export.IxlezaNET.DodaciListy.ExportToApsi(iIDDoklad)
+                    PrilohaODB_Apsi = IxleZa.EDI.Export.IxlezaNET.DodaciListy.ExportToApsi(iIDDoklad)
                 End If
 
                 If PrintEmailAttachment1.SendItems Then
@@ -219,7 +221,7 @@ Public Class Tisk_Vydejka
 
                 ' All attachment paths are passed as one semicolon-separated string; a format that
                 ' was not requested contributes an empty entry.
-                Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting, txtEmailAdress.Text, SettingForPrint.Subject(PrintGroup), SettingForPrint.EmailBody(PrintGroup), PrilohaODB & ";" & PrilohaODB_EDO & ";" & PrilohaODB_Polozky, False)
+                Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting, txtEmailAdress.Text, SettingForPrint.Subject(PrintGroup), SettingForPrint.EmailBody(PrintGroup), PrilohaODB & ";" & PrilohaODB_EDO & ";" & PrilohaODB_Polozky & ";" & PrilohaODB_Apsi, False)
 
                 ' The attachment files are deleted after sending. Each delete has its own Try, so
                 ' one failure does not keep the others. An empty path fails File.Exists and is
@@ -239,6 +241,12 @@ Public Class Tisk_Vydejka
                 Try
                     If IO.File.Exists(PrilohaODB_Polozky) Then
                         IO.File.Delete(PrilohaODB_Polozky)
+                    End If
+                Catch
+                End Try
+                Try
+                    If IO.File.Exists(PrilohaODB_Apsi) Then
+                        IO.File.Delete(PrilohaODB_Apsi)
                     End If
                 Catch
                 End Try
