@@ -9,15 +9,18 @@ Imports Infragistics.Win.UltraWinTreeNodeLayout
 Partial Public Class Vydejka
     Inherits Ixleza.Controls.IForm
 
+    Private bUlozitUspech As Boolean
+
     ''' <summary>
     ''' Writes the header to row iID of DOKLADY_Prijemky. Errors go to the error handler and are not
-    ''' rethrown, so callers such as PreSave carry on and still return True after a failed write.
+    ''' rethrown; bUlozitUspech records whether the write completed, so PreSave can return False.
     ''' </summary>
     Public Sub Ulozit()
         Dim CMD As New SqlClient.SqlCommand
         Dim SQL As String
         CMD.Connection = Database.Connection
         Dim cNewCislo As String
+        bUlozitUspech = False
         Try
 
 
@@ -95,6 +98,7 @@ Partial Public Class Vydejka
             ' Any exception skips this line, so AddNewMode stays set and the next save takes the
             ' new-note path again, asking the series for a number again.
             AddNewMode = False
+            bUlozitUspech = True
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
@@ -190,6 +194,7 @@ Partial Public Class Vydejka
         Dim frmPripojeni As New Tisk_Vydejka(iID)
         ' Reinit reloads the form after a confirmed print.
         If frmPripojeni.ShowDialog = Windows.Forms.DialogResult.OK Then Reinit()
+        frmPripojeni.Dispose()
 
     End Sub
 
@@ -291,8 +296,8 @@ Partial Public Class Vydejka
 
 
     ''' <summary>
-    ''' Returns False only when writing pending items to stock fails. Every other path ends in
-    ''' Ulozit.
+    ''' Returns False when writing pending items to stock fails or when Ulozit fails. Every other
+    ''' path ends in Ulozit.
     ''' </summary>
     Private Function PreSave() As Boolean
         'kontrola zda jsme na nejake polozce, ktera dosud neni v evidenci
@@ -321,7 +326,7 @@ Partial Public Class Vydejka
         Else
             Ulozit()
         End If
-        Return True
+        Return bUlozitUspech
     End Function
 
     ''' <summary>
