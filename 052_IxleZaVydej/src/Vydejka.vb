@@ -131,6 +131,7 @@ Partial Public Class Vydejka
         Core.NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.WaitCursor)
         Application.DoEvents()
 
+        Dim reader As System.Data.SqlClient.SqlDataReader = Nothing
         Try
             'Nacteni odberatele
             CtlOdberatel1.Nacist(iID, ctlOdberatel.TableEnum.DOKLADY_Prijemky)
@@ -142,7 +143,7 @@ Partial Public Class Vydejka
                                                                  "FROM DOKLADY_Prijemky with (nolock) " & _
                                                                  "WHERE ID=@ID", core.NETCore.Database.Connection)
             sCommand.Parameters.AddWithValue("@ID", iID)
-            Dim reader As System.Data.SqlClient.SqlDataReader = sCommand.ExecuteReader
+            reader = sCommand.ExecuteReader
             If reader.Read Then
                 ' A new slip takes a temporary series number, the server date, and the session's
                 ' user, warehouse and centre instead of the stored row. The issue type defaults to
@@ -252,6 +253,7 @@ Partial Public Class Vydejka
             Set_Tlacitka()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             ' The exception is handled here and not rethrown, so the cursor reset below always
             ' runs.
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
