@@ -26,6 +26,8 @@ Public Class Zaloha_DPHDoklady
             ' shows the message and loads nothing.
             If iIDZaloha < 1 Then
                 Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(835), MsgBoxStyle.OkOnly, Nothing, "")
+                Me.Cursor = Cursors.Default
+                Core.NETCore.UserInterface.MainForm.GetNew().SetCursor(Cursors.Default)
                 Exit Sub
             End If
 
