@@ -257,7 +257,8 @@ Public Class Zalohy
             End Select
 
 
-        Catch
+        Catch ex As Exception
+            ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
