@@ -18,7 +18,7 @@ Partial Public Class ctlDoklady
 
     ''' <summary>
     ''' Every tool key is handled here. Most cases act on Selected.Rows(0); with no row selected,
-    ''' that index throws, the empty Catch ends the click without a message, and Finally still
+    ''' that index throws, the Catch ends the click showing the error message, and Finally still
     ''' resets the cursor.
     ''' </summary>
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
@@ -158,15 +158,21 @@ Partial Public Class ctlDoklady
                         ' The ID goes through Val, so an empty cell yields ID=0 and the update
                         ' matches no row.
                         Dim SQLCommand As SqlCommand = New SqlCommand("UPDATE DOKLADY SET PrintedOnFiskal=1 WHERE ID=" & Val(Grd.Selected.Rows(0).Cells("ID").Value & ""), Core.NETCore.Database.Connection)
-                        SQLCommand.ExecuteNonQuery()
-                        Database.Close(SQLCommand)
+                        Try
+                            SQLCommand.ExecuteNonQuery()
+                        Finally
+                            Database.Close(SQLCommand)
+                        End Try
                         Nacist()
                     End If
                 Case "FiskalUnSetPrinted"
                     If Ixleza.Controls.UI.MsgboxTranslated("Odstranit vybranému dokladu příznak ""Tisknuto přes fiskální modul""?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                         Dim SQLCommand As SqlCommand = New SqlCommand("UPDATE DOKLADY SET PrintedOnFiskal=0 WHERE ID=" & Val(Grd.Selected.Rows(0).Cells("ID").Value & ""), Core.NETCore.Database.Connection)
-                        SQLCommand.ExecuteNonQuery()
-                        Database.Close(SQLCommand)
+                        Try
+                            SQLCommand.ExecuteNonQuery()
+                        Finally
+                            Database.Close(SQLCommand)
+                        End Try
                         Nacist()
                     End If
 
@@ -296,6 +302,7 @@ Partial Public Class ctlDoklady
                     AktualizovatInfoDodavatel()
             End Select
         Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             ' Finally runs on every exit, including Exit Sub and exceptions, so the wait cursor
             ' set by bulk cases is always reset.
