@@ -36,6 +36,10 @@ Partial Public Class ctlPolozkyDokladu
         Select Case TypPolozky
             Case TypPolozky.zbozi
                 If Not (AccessRightManager.OveritOpravneni(349)) Then Exit Sub
+                ' Adding goods to a credit note also needs right 16201, on top of right 349.
+                If Me.JeDobropis AndAlso Not AccessRightManager.OveritOpravneni(16201) Then
+                    Exit Sub
+                End If
             Case TypPolozky.Dobropis_zbozi
                 If Not (AccessRightManager.OveritOpravneni(349)) Then Exit Sub
             Case Else
@@ -44,6 +48,12 @@ Partial Public Class ctlPolozkyDokladu
 
         ' Service items do not use the pre-created row. AddServiceItemDialog handles them instead.
         If TypPolozky <> Vydane.Enums.TypPolozky.sluzba Then
+            ' Only the types that have a dialog below get a row.
+            Select Case TypPolozky
+                Case TypPolozky.zbozi, TypPolozky.text, TypPolozky.Sleva, TypPolozky.Zaloha, 600
+                Case Else
+                    Exit Sub
+            End Select
             ' The UPDATE below only fills in type, document, movement, rate and warranty on a row
             ' that already has intNewID. The dialogs then open that same ID.
             Dim intNewID As Integer = NewID("DOKLADY_Polozky")
@@ -76,10 +86,6 @@ Partial Public Class ctlPolozkyDokladu
             Dim fForm As Object = Nothing
             Select Case TypPolozky
                 Case TypPolozky.zbozi
-                    ' Adding goods to a credit note also needs right 16201, on top of right 349.
-                    If Me.JeDobropis AndAlso Not AccessRightManager.OveritOpravneni(16201) Then
-                        Exit Sub
-                    End If
                     fForm = New Add_Polozka_Zbozi(intNewID, Me.IDDoklad, Me.IDMena, Me.IDMenaCizi, Me.IDPartner, Me.IDPrijemce, Me.Kurz, True, False, "", Me.JeDobropis)
                 Case TypPolozky.text
                     fForm = New Add_Polozka_text(intNewID, Me.IDDoklad, Me.IDMena, Me.IDMenaCizi, Me.IDPartner, Me.Kurz, True, False, "", Me.JeDobropis)
@@ -148,6 +154,12 @@ Partial Public Class ctlPolozkyDokladu
         If Doklad.Tisknuto(Me.IDDoklad) AndAlso Not (CurrentConnection.mdCurrent.User.IsSupervisor) And Not (AccessRightManager.OveritOpravneni(373, False)) Then
             sReadOnly = True
             sReadOnlyReason = LocalizedString(1036)
+        End If
+
+        ' As in Edit, only a supervisor may change a read-only document.
+        If sReadOnly AndAlso Not CurrentConnection.mdCurrent.User.IsSupervisor Then
+            MsgboxTranslated(sReadOnlyReason, MsgBoxStyle.OkOnly, Nothing, "")
+            Exit Sub
         End If
 
         ' Clearing discounts needs right 351, the same right as editing.
