@@ -218,13 +218,17 @@ Partial Public Class ctlPolozkyDokladu
                 ' The markup percent typed in the box is converted with cSysnum. True prices
                 ' from the list purchase price, and False, in the next case, prices from the
                 ' warehouse price.
-                Dim i As Double = Core.NETCore.Database.cSysnum(InputBox("Přirážka %", "Přirážka k ceníkové nákupní ceně"))
+                Dim s As String = InputBox("Přirážka %", "Přirážka k ceníkové nákupní ceně")
+                If s.Trim = "" Then Exit Sub
+                Dim i As Double = Core.NETCore.Database.cSysnum(s)
                 For Each id As Integer In Grd.SelectedIDs
                     Core.NETCore.Doklady.Vydane.Polozka.UpdateCustomerPrice(id, i, True)
                 Next
                 Nacist()
             Case "VypocetzSC"
-                Dim i As Double = Core.NETCore.Database.cSysnum(InputBox("Přirážka %", "Přirážka ke skladové ceně"))
+                Dim s As String = InputBox("Přirážka %", "Přirážka ke skladové ceně")
+                If s.Trim = "" Then Exit Sub
+                Dim i As Double = Core.NETCore.Database.cSysnum(s)
                 For Each id As Integer In Grd.SelectedIDs
                     Core.NETCore.Doklady.Vydane.Polozka.UpdateCustomerPrice(id, i, False)
                 Next
@@ -233,10 +237,14 @@ Partial Public Class ctlPolozkyDokladu
                 ' The form receives all item IDs as well as the selected ones. The grid is
                 ' reloaded and the event raised only when it closes with OK.
                 frm = New frmUpdatePrice(Me.IDDoklad, Grd.IDs, Grd.SelectedIDs)
-                If frm.ShowDialog = DialogResult.OK Then
-                    Nacist()
-                    RaiseEvent event_OnEdit(Grd.IDs.Count)
-                End If
+                Try
+                    If frm.ShowDialog = DialogResult.OK Then
+                        Nacist()
+                        RaiseEvent event_OnEdit(Grd.IDs.Count)
+                    End If
+                Finally
+                    frm.Dispose()
+                End Try
 
             Case "PrintLabelsByAmount"
                 ' Label copies per product are taken from the Mnozstvi_Vydej column. The next
