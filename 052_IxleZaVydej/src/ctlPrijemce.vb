@@ -170,6 +170,7 @@ Public Class ctlPrijemce
             ' Equal IDs mean the customer is the receiver, e.g. 15 and 15. Two NULLs (0 and 0) and
             ' a missing row (-1 and -1) also land here. A differing positive ID is a branch, e.g.
             ' 15 and 42. Anything else, e.g. -2, gets the free-text item.
+            Loaded = False
             If iIDOdberatel = iIDPrijemce Then
                 NacistTypyPrijemce(-1)
             ElseIf iIDOdberatel <> iIDPrijemce And iIDPrijemce > 0 Then
@@ -399,7 +400,7 @@ Public Class ctlPrijemce
     End Sub
 
     ''' <summary>
-    ''' False until the first Nacist finishes.
+    ''' False while Nacist loads, so selecting the receiver there keeps the stored address.
     ''' </summary>
     Private Loaded As Boolean = False
 
