@@ -108,7 +108,7 @@ Public Class ctlVydejky
             ' when at least one item still has ID_Doklad = -1, i.e. is not invoiced. StavFakturace
             ' example: 5 items with 5 uninvoiced gives Nevyfakturováno, 5 with 2 gives Částečně, 5
             ' with 0 gives Vyfakturováno, and no items gives Prázdné. FakturaceProcenta example: 4
-            ' items with 1 uninvoiced gives 100 - (100 / 4) * 1 = 75. DocGroup -1 is shown as
+            ' items with 1 uninvoiced gives 100 - (100.0 * 1) / 4 = 75. DocGroup -1 is shown as
             ' empty. Expedice shows 'S něčím' when Expedovat_sNecim = 1, 'Dnes' when the dispatch
             ' date is today by the server clock, and otherwise day.month.year with no leading
             ' zeros. ObjednavkyExpedovat counts orders with Expedovat = 1 for the whole customer,
@@ -150,7 +150,7 @@ Public Class ctlVydejky
             "        SOUCET_CIZI.Castka as CastkaCizi, " & _
             "        SOUCET_CIZI.CastkasDPH as CastkasDPHCizi, " & _
             vbTab & vbTab & vbTab & vbTab & vbTab & "Meny2.Val_2 as MenaCizi, " & _
-            "        CASE WHEN isnull(SOUCET.Pocet,0) > 0 THEN 100 - (100 / isnull(SOUCET.Pocet,0))  *  isnull(SOUCETNevyfakturovany.Pocet,0) ELSE 100 END as FakturaceProcenta  , " & _
+            "        CASE WHEN isnull(SOUCET.Pocet,0) > 0 THEN 100 - (100.0 * isnull(SOUCETNevyfakturovany.Pocet,0)) / isnull(SOUCET.Pocet,0) ELSE 100 END as FakturaceProcenta  , " & _
             "        DOKLADY_Prijemky.Datum_Expedice  , " & _
             "         CASE WHEN Expedovat_sNecim=1 THEN 'S něčím' ELSE CASE WHEN Day(Datum_Expedice)=Day(GetDate()) AND Month(Datum_Expedice)=Month(GetDate()) AND Year(Datum_Expedice)=Year(GetDate()) THEN 'Dnes' ELSE (convert(nvarchar(2),day(Datum_Expedice)) + '.' + convert(nvarchar(2),month(Datum_Expedice)) + '.' + convert(nvarchar(4),year(Datum_Expedice))) END END AS Expedice, " & _
             "        CASE WHEN isnull(DOKLADY_Prijemky.Printed,0)=1 THEN 'ANO' ELSE 'NE' END as Tisknuto, " & _
