@@ -198,7 +198,7 @@ Partial Class frmAddDoklad
         Me.Opt_Type_6.Size = New System.Drawing.Size(295, 22)
         Me.InboxControlStyler1.SetStyleSettings(Me.Opt_Type_6, New Infragistics.Win.AppStyling.Runtime.InboxControlStyleSettings(Infragistics.Win.DefaultableBoolean.[Default]))
         Me.Opt_Type_6.TabIndex = 426
-        Me.Opt_Type_6.Tag = "<LS:582#>"
+        Me.Opt_Type_6.Tag = ""
         Me.Opt_Type_6.Text = "Faktura za body"
         Me.Opt_Type_6.UseVisualStyleBackColor = False
         '
