@@ -49,7 +49,7 @@ Public Class frmAddDoklad
     Private Sub Frm_SelectType_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Try
             ' Runs on every activation. Focus failures are ignored.
-            Opt_Type_1.Focus()
+            If Opt_Type_1.Checked Then Opt_Type_1.Focus()
         Catch : End Try
     End Sub
 
@@ -69,9 +69,9 @@ Public Class frmAddDoklad
             Return False
         End If
 
-        ' The credit block is skipped when the type passed to the constructor is a credit note or
-        ' points invoice. The customer checked here is also the constructor's.
-        If Core.NETCore.Partneri.Partner.BlokovatObjednavkyClient(iIDPartner) And Not iIDDruhDokladu = Enums.Druhy.DobropisFaktury And Not iIDDruhDokladu = Enums.Druhy.FakturaZaBody Then
+        ' The credit block is skipped when the selected type is a credit note or
+        ' points invoice. The customer checked here is the selected one.
+        If Core.NETCore.Partneri.Partner.BlokovatObjednavkyClient(AX_Zakaznik1.IDKontakt) And Not Opt_Type_5.Checked And Not Opt_Type_6.Checked Then
             Ixleza.Controls.UI.MsgboxTranslated("Zákazník má překročen kredit. Vytvoření objednávky je blokováno.", MsgBoxStyle.Information, Nothing, "")
             Return False
         End If
@@ -92,6 +92,7 @@ Public Class frmAddDoklad
             Me.DialogResult = Windows.Forms.DialogResult.Ignore
             Me.Close()
             frm.ShowDialog()
+            frm.Dispose()
         Else
             Ixleza.Controls.UI.MsgboxTranslated("Není vybrán zákazník.", MsgBoxStyle.Information, Nothing, "")
         End If
