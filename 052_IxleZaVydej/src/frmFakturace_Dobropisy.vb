@@ -126,7 +126,7 @@ Public Class frmFakturace_Dobropisy
             ' is |sum of Mnozstvi_Prijem| minus |sum of Mnozstvi_Vydej on rows already on a
             ' document|, and only cards with a positive result are returned. Example: receipts
             ' summing to -6 and settled issues of 2 give 4. CenaMJ is the largest absolute
-            ' Cena_Celkem_PoSleve among rows with negative Mnozstvi_Prijem, or 0 when there is
+            ' Cena_MJ_PoSleve among rows with negative Mnozstvi_Prijem, or 0 when there is
             ' none.
             cmd.CommandText = "DECLARE @IDsklad int ; SET @IDSklad= @ID_Sklad " &
                 "SELECT	    (abs(ISNULL(Dodavatele.MJPrijem,0.00)) - ABS(isnull(ZakazniciVyrizeno.MJVydej ,0.00)))  as MJDobropisovat , " &
@@ -138,7 +138,7 @@ Public Class frmFakturace_Dobropisy
                 "                   (SELECT Sum(Mnozstvi_Prijem) as MJPrijem, ID_SkladKarta  FROM DOKLADY_Polozky GROUP BY ID_SkladKarta) Dodavatele " &
                 "                   ON SkladKarty.ID = Dodavatele.ID_SkladKarta  " &
                 "                   LEFT JOIN " &
-                "                   (SELECT Max(ID) as ID , Max(abs(Cena_Celkem_PoSleve)) as CenaMJ,  ID_SkladKarta  FROM DOKLADY_Polozky WHERE Mnozstvi_Prijem < 0 GROUP BY ID_SkladKarta) DodavateleCena " &
+                "                   (SELECT Max(ID) as ID , Max(abs(Cena_MJ_PoSleve)) as CenaMJ,  ID_SkladKarta  FROM DOKLADY_Polozky WHERE Mnozstvi_Prijem < 0 GROUP BY ID_SkladKarta) DodavateleCena " &
                 "                   ON SkladKarty.ID = DodavateleCena.ID_SkladKarta  " &
                 "                   LEFT JOIN " &
                 "                   (SELECT Sum(Mnozstvi_Vydej) as MJVydej,  ID_SkladKarta  FROM DOKLADY_Polozky WHERE ID_Doklad  = -1 GROUP BY ID_SkladKarta) ZakazniciNevyrizeno " &
@@ -170,7 +170,7 @@ Public Class frmFakturace_Dobropisy
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             Core.NETCore.Database.Close(rst, cmd)
-
+            treeFakturace.EndUpdate()
         End Try
 
     End Sub
@@ -441,24 +441,26 @@ Public Class frmFakturace_Dobropisy
     End Sub
 
     ''' <summary>
-    ''' EmptyP turns True once a visible item is found and is reset per partner only. It
-    ''' therefore carries over from one slip of a partner to the next. A partner with no visible
+    ''' EmptyP turns True once a visible item is found and is reset per partner. EmptyV does the
+    ''' same per slip, and a slip with no visible item is hidden. A partner with no visible
     ''' item at all is hidden.
     ''' </summary>
     Private Sub HideEmptyNodes()
         Dim EmptyP As Boolean
+        Dim EmptyV As Boolean
 
         For Each nodeOdberatel As UltraWinTree.UltraTreeNode In treeFakturace.Nodes
             EmptyP = False
             'Ve vruchole vsech je to samé (protoze jsou v sobe ulozeny) takze to reste jen u nodeOdberatel
             For Each nodeVydejka As UltraWinTree.UltraTreeNode In nodeOdberatel.Nodes
+                EmptyV = False
                 For Each nodePolozka As UltraWinTree.UltraTreeNode In nodeVydejka.Nodes
                     If nodePolozka.Visible Then
                         EmptyP = True
-
+                        EmptyV = True
                     End If
                 Next
-                If Not EmptyP Then
+                If Not EmptyV Then
                     nodeVydejka.Visible = False
                 End If
 
@@ -578,37 +580,40 @@ Public Class frmFakturace_Dobropisy
                 If iIDFirstVydejka > 0 Then
                     cmd = New SqlClient.SqlCommand("SELECT * from DOKLADY_Prijemky with (nolock) where ID=" & iIDFirstVydejka, Core.NETCore.Database.Connection)
                     rst = cmd.ExecuteReader
+                    Try
 
-                    ' If the slip row is not found, iIDDobropis stays -1 and this partner's
-                    ' items are skipped.
-                    If rst.Read Then
-                        Dim info As New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions
-                        With info
-                            .DruhDokladu = Core.NETCore.Doklady.Vydane.Enums.Druhy.Dobropis
-                            .IDPartner = Val(rst.Item("ID_Dodavatel") & "")
-                            .IDPrijemce = Val(rst.Item("ID_Prijemce") & "")
-                            .IDFormaUhrady = Val(rst.Item("ID_FormaUhrady") & "")
-                            .IDDoprava = Val(rst.Item("ID_Doprava") & "")
-                            .IDDopravaPoddoprava = Val(rst.Item("ID_Doprava_Poddoprava") & "")
+                        ' If the slip row is not found, iIDDobropis stays -1 and this partner's
+                        ' items are skipped.
+                        If rst.Read Then
+                            Dim info As New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions
+                            With info
+                                .DruhDokladu = Core.NETCore.Doklady.Vydane.Enums.Druhy.Dobropis
+                                .IDPartner = Val(rst.Item("ID_Dodavatel") & "")
+                                .IDPrijemce = Val(rst.Item("ID_Prijemce") & "")
+                                .IDFormaUhrady = Val(rst.Item("ID_FormaUhrady") & "")
+                                .IDDoprava = Val(rst.Item("ID_Doprava") & "")
+                                .IDDopravaPoddoprava = Val(rst.Item("ID_Doprava_Poddoprava") & "")
 
-                            'Zjistime Objednavku
-                            .IDOriginDocument = Core.NETCore.Warehouse.Vydejka.GetOriginDocumentIDByFirstItem(iIDFirstVydejka)
+                                'Zjistime Objednavku
+                                .IDOriginDocument = Core.NETCore.Warehouse.Vydejka.GetOriginDocumentIDByFirstItem(iIDFirstVydejka)
 
-                        End With
+                            End With
 
-                        ' The header (partner, recipient, payment, transport, origin document)
-                        ' comes from the first ticked slip only. Other slips of the same
-                        ' partner just add their items to this note.
-                        iIDDobropis = Core.NETCore.Doklady.Vydane.Doklad.Create(info)
-                        ' DUZP takes the time captured at the start of this partner's pass.
-                        Core.NETCore.Doklady.Vydane.Doklad.DUZP(iIDDobropis) = dDatumZmeny
+                            ' The header (partner, recipient, payment, transport, origin document)
+                            ' comes from the first ticked slip only. Other slips of the same
+                            ' partner just add their items to this note.
+                            iIDDobropis = Core.NETCore.Doklady.Vydane.Doklad.Create(info)
+                            ' DUZP takes the time captured at the start of this partner's pass.
+                            Core.NETCore.Doklady.Vydane.Doklad.DUZP(iIDDobropis) = dDatumZmeny
 
-                        'Plnime z vydejky
-                        Core.NETCore.Doklady.Vydane.Doklad.ImportInfoOdberatel_zVydejky(iIDDobropis, iIDPartner, iIDFirstVydejka)
-                        Core.NETCore.Doklady.Vydane.Doklad.ImportInfoPrijemce_zVydejky(iIDDobropis, iIDFirstVydejka)
+                            'Plnime z vydejky
+                            Core.NETCore.Doklady.Vydane.Doklad.ImportInfoOdberatel_zVydejky(iIDDobropis, iIDPartner, iIDFirstVydejka)
+                            Core.NETCore.Doklady.Vydane.Doklad.ImportInfoPrijemce_zVydejky(iIDDobropis, iIDFirstVydejka)
 
-                    End If
-                    Core.NETCore.Database.Close(rst, cmd)
+                        End If
+                    Finally
+                        Core.NETCore.Database.Close(rst, cmd)
+                    End Try
 
 
                     MainForm.GetNew.RaiseProgress(6, 2, Translator.LocalizedString(911))
@@ -745,13 +750,13 @@ Public Class frmFakturace_Dobropisy
     Private Sub treeFakturace_CellValueChanged(sender As Object, e As UltraWinTree.CellValueChangedEventArgs) Handles treeFakturace.CellValueChanged
 
         ' Keys end in "_ODB", "_V" or "_P", so Contains picks the level. A slip set to Checked
-        ' ticks all its items, hidden ones included; any other value unticks them all.
+        ' ticks all its visible items; any other value unticks them all.
         If e.Cell.Node.Key.Contains("_V") Then
             'Vydejka
             If e.CurrentValue = CheckState.Checked Then
                 For Each nodPolozka As UltraWinTree.UltraTreeNode In e.Cell.Node.Nodes
                     'polozky
-                    nodPolozka.Cells("Vydat").Value = CheckState.Checked
+                    If nodPolozka.Visible Then nodPolozka.Cells("Vydat").Value = CheckState.Checked
                 Next
             Else
                 For Each nodPolozka As UltraWinTree.UltraTreeNode In e.Cell.Node.Nodes
@@ -930,13 +935,13 @@ Public Class frmFakturace_Dobropisy
 
             Case "SelectAll"
 
-                ' Only visible slips are touched, but every item under them is, hidden ones
-                ' included.
+                ' Only visible slips are touched, and only the visible items under them are
+                ' ticked.
                 For Each nd1 As UltraWinTree.UltraTreeNode In treeFakturace.Nodes
                     For Each nd2 As UltraWinTree.UltraTreeNode In nd1.Nodes
                         If nd2.Visible Then
                             For Each nd3 As UltraWinTree.UltraTreeNode In nd2.Nodes
-                                nd3.Cells("Vydat").Value = CheckState.Checked
+                                If nd3.Visible Then nd3.Cells("Vydat").Value = CheckState.Checked
                                 nd3.Update()
                             Next
                             nd2.Cells("Vydat").Value = CheckState.Checked
