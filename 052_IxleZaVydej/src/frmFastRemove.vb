@@ -41,8 +41,8 @@ Public Class frmFastRemove
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Dim newId As Integer = Core.NETCore.Warehouse.Vydejka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, -1, -1, Core.NETCore.Warehouse.Enums.DruhVydeje.kDruhInventarni, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, False, -1, New Core.NETCore.Warehouse.Vydejka.CreateOptions())
-                Core.NETCore.Warehouse.Vydejka.InterniVydejka(newId) = True
                 If newId > 0 Then
+                    Core.NETCore.Warehouse.Vydejka.InterniVydejka(newId) = True
                     Dim newidSC As Integer = Core.NETCore.Warehouse.SkladoveKarty.Karta.GetID(iIDProdukt, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, True)
 
                     Dim intMeridlo_Zakladni As Integer = Core.NETCore.Produkty.Skupina.MernaJednotka_Zakladni(iIDSkupina)
