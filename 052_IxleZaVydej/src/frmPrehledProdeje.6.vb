@@ -375,7 +375,7 @@ Partial Public Class frmPrehledProdeje
             Dim bIsOK As Boolean = True
             Dim iIDDocument As Integer = 0
             For Each row As Infragistics.Win.UltraWinGrid.UltraGridRow In grdItemsToMake.Rows
-                iIDDocument = Val(row.Cells("IDDoklad").Value)
+                iIDDocument = Val(row.Cells("IDDoklad").Value & "")
                 If iIDDocument <= 0 Then
                     bIsOK = False
                     Exit For
