@@ -123,7 +123,7 @@ Public Class frmVydejka_Editor
 												"               LEFT OUTER JOIN " & _
 												"               DOKLADY_CIS_Typy ON DOKLADY.ID_TypDokladu = DOKLADY_CIS_Typy.ID " & _
 												"               LEFT OUTER JOIN " & _
-												"               DOKLADY_Uhrady with (nolock) ON DOKLADY.ID = DOKLADY_Uhrady.ID_Doklad " & _
+												"               (SELECT DISTINCT ID_Doklad FROM DOKLADY_Uhrady with (nolock)) DOKLADY_Uhrady ON DOKLADY.ID = DOKLADY_Uhrady.ID_Doklad " & _
 												"               LEFT OUTER JOIN " & _
 												"               v_KONTAKTY_Nazev with (nolock)  ON DOKLADY.ID_Kontakt = v_KONTAKTY_Nazev.ID " & _
 												"               LEFT OUTER JOIN " & _
@@ -323,12 +323,12 @@ Public Class frmVydejka_Editor
 	End Sub
 
 	Public Sub Nacist_Polozky()
+		If iIDDokument < 1 Then Return
 		System.Windows.Forms.Application.DoEvents()
 		Me.Cursor = Cursors.WaitCursor
 		Core.NETCore.UserInterface.MainForm.GetNew().SetCursor(Cursors.WaitCursor)
 		System.Windows.Forms.Application.DoEvents()
 		Try
-			If iIDDokument < 1 Then Return
 
 			Dim sqlString As String
 			Dim dtTbl As SqlClient.SqlDataAdapter
