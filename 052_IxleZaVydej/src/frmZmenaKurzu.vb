@@ -97,6 +97,7 @@ Public Class frmZmenaKurzu
             End If
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Me.DialogResult = Windows.Forms.DialogResult.None
         Finally
             Database.Close(cmd)
             ' Runs in Finally, so the document totals are recalculated even when the item
@@ -137,6 +138,7 @@ Public Class frmZmenaKurzu
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() = True Then
                 Ulozit()
+                If Me.DialogResult <> Windows.Forms.DialogResult.OK Then e.Cancel = True
             Else
                 ' Resetting DialogResult together with e.Cancel keeps the dialog open after a
                 ' failed validation.
