@@ -12,13 +12,13 @@ Public Class frmZmenaRidice
         Try
             ' Added first, so index 0 is always the no-driver entry with value -1.
             cBox.Items.Add(-1, "--- Bez řidiče ---")
-            ' The LEFT JOIN keeps drivers missing from the view, whose ID and name then come back
+            ' The LEFT JOIN keeps drivers missing from the view, whose name then comes back
             ' as NULL.
-            SQLCommand.CommandText = "   SELECT      v_UZIVATELE_Jmeno.ID, v_UZIVATELE_Jmeno.Uzivatel    FROM        (SELECT ID FROM UZIVATELE WHERE ISNULL(Je_Ridic, 0) = 1) Uzivatele    LEFT JOIN   v_UZIVATELE_Jmeno ON v_UZIVATELE_Jmeno.ID = Uzivatele.ID    ORDER BY    v_UZIVATELE_Jmeno.Uzivatel"
+            SQLCommand.CommandText = "   SELECT      Uzivatele.ID, v_UZIVATELE_Jmeno.Uzivatel    FROM        (SELECT ID FROM UZIVATELE WHERE ISNULL(Je_Ridic, 0) = 1) Uzivatele    LEFT JOIN   v_UZIVATELE_Jmeno ON v_UZIVATELE_Jmeno.ID = Uzivatele.ID    ORDER BY    v_UZIVATELE_Jmeno.Uzivatel"
             SQLReader = SQLCommand.ExecuteReader
             Do While SQLReader.Read
-                ' Appending "" turns DBNull into an empty string, so such a row gets ID 0 and a
-                ' blank name.
+                ' Appending "" turns a DBNull name into an empty string, so such a row keeps its ID
+                ' and gets a blank name.
                 cBox.Items.Add(Val(SQLReader("ID") & ""), Trim(SQLReader("Uzivatel") & ""))
             Loop
             cBox.SelectedIndex = 0
