@@ -19,6 +19,7 @@ Public Class AddPolozka_Sluzba
     Private iReadOnly As Boolean = False
     Private Loaded As Boolean = False
     Private iReadOnlyMsg As String = ""
+    Private iUlozeno As Boolean = False
 
     Private iIDMena As Integer = -1
     Private iIDMenaCizi As Integer = -1
@@ -122,6 +123,7 @@ Public Class AddPolozka_Sluzba
     End Sub
 
     Private Sub Ulozit()
+        iUlozeno = False
         Try
             Dim cmd As New SqlClient.SqlCommand("UPDATE		OBJEDNAVKY_Polozky  SET " & _
                                                 "			ID_Objednavka=" & iIDObjednavka & ", " & _
@@ -162,6 +164,7 @@ Public Class AddPolozka_Sluzba
 
             ' Prices are saved after the line row, keyed by the same iID.
             CtlCeny1.Ulozit(iID)
+            iUlozeno = True
 
 
         Catch ex As Exception
@@ -255,6 +258,7 @@ Public Class AddPolozka_Sluzba
             Case DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
+                    If Not iUlozeno Then e.Cancel = True
                 Else
                     ' Keeps the dialog open so the user can correct the input; nothing is saved.
                     e.Cancel = True
@@ -262,6 +266,7 @@ Public Class AddPolozka_Sluzba
             Case DialogResult.Retry
                 If ValidateForm() Then
                     Ulozit()
+                    If Not iUlozeno Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
@@ -306,7 +311,7 @@ Public Class AddPolozka_Sluzba
             CtlServiceItem1.isReadOnly = False
             nmeMnozstvi.ReadOnly = False
             cboMJednotky.ReadOnly = False
-            btnRefreshPrice.Enabled = True
+            btnRefreshPrice.Enabled = NETCore.Users.AccessRightManager.OveritOpravneni(459, False)
         End If
 
     End Sub
