@@ -101,9 +101,9 @@ Partial Class Add_Polozka
                 ' cancelled, e.g. 10 - 3 - 2 = 5.
                 Me.OriginMJ = Me.nmeMnozstvi.Value - Me.nmDodano.Value - Me.nm_Zruseno.Value
 
-                ' On load this shows MJSkladem, while a product change or a price refresh
-                ' shows MJDispozice.
-                Me.nmDispozice.Value = Warehouse.SkladoveKarty.Karta.MJZustatek(Val(odr("ID_Produkt") & ""), Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo().IDSklad).MJSkladem
+                ' On load this shows MJDispozice, the same as a product change or a price
+                ' refresh.
+                Me.nmDispozice.Value = Warehouse.SkladoveKarty.Karta.MJZustatek(Val(odr("ID_Produkt") & ""), Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo().IDSklad).MJDispozice
                 Ciselniky.Ciselnik.FillList(20, cboMJednotky, 1, Val(odr("ID_MJednotka") & ""), False, " ", CType(-1, Core.CoreOld.enums_CntrSortType), CType(1, Core.CoreOld.enums_CntrSortOrder))
                 ' Neobjednavat is checked only when the stored value is exactly 1, while
                 ' Nerezervovat below is checked for any nonzero value.
