@@ -57,11 +57,14 @@ Public Class FastOrderWizard
     End Function
     Private Sub grd_CellChange(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles grd.CellChange
         If e.Cell.Column.Key = "Pocet" Then
-            ' Commits the edited row to the bound table before the total is recomputed, so the
-            ' label follows the typed quantity instead of lagging one edit behind.
+            ' Commits the edited row to the bound table before the total is recomputed. The
+            ' typed quantity itself reaches the label when the cell is committed.
             e.Cell.Row.Update()
 
         End If
+        VypocetPokladny()
+    End Sub
+    Private Sub grd_AfterCellUpdate(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles grd.AfterCellUpdate
         VypocetPokladny()
     End Sub
     ''' <summary>
