@@ -140,11 +140,14 @@ Public Class FrmObjednavkyUI
             Dim dtb As New DataTable()
             ' Reads the whole result into a DataTable before binding, so the grid does not depend
             ' on the open reader.
-            dtb.Load(oCmd.ExecuteReader())
+            Try
+                dtb.Load(oCmd.ExecuteReader())
+            Finally
+                Core.NETCore.Database.Close(oCmd)
+            End Try
 
             Me.Grd.DataSource = dtb
 
-            Core.NETCore.Database.Close(oCmd)
             ' These date columns are set read-only only after binding, on the table the grid now
             ' holds.
             dtb.Columns("Odeslani_Datum").ReadOnly = True
