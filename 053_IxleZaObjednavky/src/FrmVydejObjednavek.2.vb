@@ -144,7 +144,7 @@ Partial Public Class FrmVydejObjednavek
             .Columns("Nazev_Polozky").Header.Caption = "Název" & vbNewLine & "skupiny"
             .Columns("AvailQty").Header.Caption = "Připraveno" & vbNewLine & "(ihned)"
             .Columns("AvailQtyTotal").Header.Caption = "Připraveno" & vbNewLine & "(po záměně)"
-            .Columns("Mnozstvi_Objednano").Header.Caption = "Zbývá" & vbNewLine & "dodat"
+            .Columns("Mnozstvi_Objednano").Header.Caption = "Objednáno" & vbNewLine & ""
             .Columns("Mnozstvi_Dodano").Header.Caption = "Dodáno" & vbNewLine & ""
             .Columns("Mnozstvi_Skladem").Header.Caption = "Skladem"
             .Columns("Mnozstvi_Skladem_Skupina").Header.Caption = "Skladem" & vbNewLine & "(ostatní)"
