@@ -91,8 +91,8 @@ Partial Public Class FrmVydejObjednavek
             ' An empty or zero AvailQty shows the reject icon. The OK icon appears only when the
             ' available quantity equals the currently released quantity. For example, 5 and 5
             ' gives OK, while 5 and 3 gives the up arrow.
-            If Val(e.Row.Cells("AvailQty").Value & "") > 0 Then
-                If Val(e.Row.Cells("AvailQty").Value & "") = Val(e.Row.Cells("ReleasedQtyCurrent").Value & "") Then
+            If NETCore.Database.cSysnum(e.Row.Cells("AvailQty").Value & "") > 0 Then
+                If NETCore.Database.cSysnum(e.Row.Cells("AvailQty").Value & "") = NETCore.Database.cSysnum(e.Row.Cells("ReleasedQtyCurrent").Value & "") Then
                     e.Row.Cells("ImgUvolneno").Appearance = Grd.DisplayLayout.Appearances("IsReleased")
                 Else
                     e.Row.Cells("ImgUvolneno").Appearance = Grd.DisplayLayout.Appearances("IsNotReleased")
