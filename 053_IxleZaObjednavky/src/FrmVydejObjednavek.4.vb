@@ -232,7 +232,7 @@ Partial Public Class FrmVydejObjednavek
                         End If
                     Else
 
-                        If Dodavatele.Objednavka.FinishOrder(Me.Grd.Selected.Rows(0).Cells("ID").Value) = False Then
+                        If Objednavka.CancelOrder(Me.Grd.Selected.Rows(0).Cells("ID").Value) = True Then
                             Call Nacist()
                         End If
                     End If
