@@ -20,7 +20,8 @@ Partial Public Class FrmVydejObjednavek
       cmd_upd.CommandText = "UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Odecet=" & IIf(Pocet = 0, "NULL", Database.cSQLnum(Pocet)) & ", Vychystano=" & IIf(Vychystano, 1, 0) & " WHERE ID=" & IDPolozka
       cmd_upd.Connection = Database.Connection
       cmd_upd.ExecuteNonQuery()
-    Catch
+    Catch ex As Exception
+      Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
     Finally
       Database.Close(cmd_upd)
     End Try
@@ -336,6 +337,16 @@ Partial Public Class FrmVydejObjednavek
   End Sub
 #End Region
 
+  Private sLastSelectedItemsKey As String = ""
+
+  Private Function SelectedItemsKey() As String
+    Dim sb As New System.Text.StringBuilder
+    For Each row As UltraGridRow In Grd.Selected.Rows
+      If row.IsDataRow Then sb.Append(row.Cells("ID_Polozka").Value & "").Append(",")
+    Next
+    Return sb.ToString
+  End Function
+
   Private Sub Grd_OnSelectionChange() Handles Grd.OnSelectionChange
     If Grd.Selected.Rows.Count > 0 Then
 
@@ -343,9 +354,10 @@ Partial Public Class FrmVydejObjednavek
       If Grd.Selected.Rows.Count = 1 And Grd.Selected.Rows(0).IsDataRow = False Then
         Set_Tlacitka()
         Exit Sub
-      ElseIf Grd.Selected.Rows.Count = iLastSelectedItemsCount And Grd.Selected.Rows(0).Cells("ID_Polozka").Value = iLastSelectedItemID Then
+      ElseIf Grd.Selected.Rows.Count = iLastSelectedItemsCount And Grd.Selected.Rows(0).Cells("ID_Polozka").Value = iLastSelectedItemID And SelectedItemsKey() = sLastSelectedItemsKey Then
         Exit Sub
       Else
+        sLastSelectedItemsKey = SelectedItemsKey()
         iLastSelectedItemsCount = Grd.Selected.Rows.Count
         iLastSelectedItemID = CInt(Grd.Selected.Rows(0).Cells("ID_Polozka").Value)
       End If
