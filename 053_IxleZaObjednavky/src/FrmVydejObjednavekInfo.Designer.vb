@@ -104,9 +104,9 @@ Partial Public Class FrmVydejObjednavekInfo
         'FrmVydejObjednavekInfo_Fill_Panel
         '
         Me.FrmVydejObjednavekInfo_Fill_Panel.BackColor = System.Drawing.SystemColors.Control
+        Me.FrmVydejObjednavekInfo_Fill_Panel.Controls.Add(Me.ChkZrusitCoChybi)
         Me.FrmVydejObjednavekInfo_Fill_Panel.Controls.Add(Me.Panel1)
         Me.FrmVydejObjednavekInfo_Fill_Panel.Controls.Add(Me.MenuSplitterV1)
-        Me.FrmVydejObjednavekInfo_Fill_Panel.Controls.Add(Me.ChkZrusitCoChybi)
         Me.FrmVydejObjednavekInfo_Fill_Panel.Controls.Add(Me.Panel2)
         Me.FrmVydejObjednavekInfo_Fill_Panel.Cursor = System.Windows.Forms.Cursors.Default
         Me.FrmVydejObjednavekInfo_Fill_Panel.Dock = System.Windows.Forms.DockStyle.Fill
