@@ -454,9 +454,9 @@ Partial Public Class FrmVydejObjednavekInfo
                         UI.MsgboxTranslated("Je překročen maximální limit pro vystavení paragonu." & vbNewLine & "Limit je " & Format(Limit, "# ### ##0.00") & NETCore.WorldRegions.Currency.Currency.Zkratka & vbNewLine & "Paragon nelze vystavit.", MsgBoxStyle.Information, Nothing, "")
                         Return False
                     End If
-                ' Only this action is checked against the cash invoice limit. Faktura and
-                ' FakturaHotove do not reach this case.
-                Case BasketFinisher.FinishAction.Objednavka
+                ' Only this action is checked against the cash invoice limit. FakturaHotove
+                ' does not reach this case.
+                Case BasketFinisher.FinishAction.Faktura
                     If NETCore.Partneri.Partner.PaymentType(IDZakaznik) = NETCore.Payments.Enums.PaymentTypes.Platba_v_hotovosti Then
                         Dim Limit As Double = Config.Global.Documents.Output.O.CashDocLimitIvoice
                         If Limit < aPrice And Limit > 0 Then
