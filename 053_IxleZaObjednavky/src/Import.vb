@@ -43,7 +43,14 @@ Public Class Import
     Private Sub Start()
         Me.Started = True
         Me.SetTlacitka()
-        Me.StartTHR()
+        Try
+            Me.StartTHR()
+        Finally
+            Me.Started = False
+            Me.Stopped = False
+            Me.SetProgress()
+            Me.SetTlacitka()
+        End Try
     End Sub
     ''' <summary>
     ''' Runs on the UI thread. The Stop button works only because SetProgress calls
