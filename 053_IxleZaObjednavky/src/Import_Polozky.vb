@@ -372,7 +372,7 @@ Public Class Import_Polozky
 
                     Dim objRequestItem As New InterfaceDefinition.WSExchange.WSExchangeOrders.OrderRequest.OrderRequestItem(-1, Data, Vyrobce, nMnozstvi, IDVyrobce, IDPobocka, IDDepo, ObjKodOdberatel, ObjKodOdberatelVyrobce)
 
-                    If chkImportCena.Checked Then
+                    If chkImportCena.Checked AndAlso Val(cboCena.SelectedItem.DataValue & "") <> -1 Then
                         objRequestItem.CustomerOwnPrice = True
                         objRequestItem.CustomerOwnUnitPrice = IDCena
                     End If
