@@ -72,24 +72,24 @@ Public Class NavrhObjednavky
                                      "INNER JOIN            SKLAD_Produkty SKLAD_Produkty_Top  ON DOKLADY_Polozky.ID_Produkt=SKLAD_Produkty_Top.ID            " &
                                      "INNER JOIN            DOKLADY ON DOKLADY_Polozky.ID_Doklad=DOKLADY.ID            " &
                                      "WHERE   isnull(Je_Storno,0)=0 And                    " &
-                                     "Datum>='" & Format(cStart, "dd.MM.yyyy") & " 00:00:01' AND                    " &
+                                     "Datum>='" & Format(cStart, "dd.MM.yyyy") & " 00:00:00' AND                    " &
                                      "Datum<='" & Format(cEnd, "dd.MM.yyyy") & " 23:59:59'  ) DTBL_Prodej GROUP BY ID_Produkt ) DTBL_Prodej "
             ' Goods in transit are receipt lines (movement type 1) flagged to be taken into stock
-            ' but not yet received. Unlike sales and demand, this is keyed by the item's own ID,
-            ' not by ID_Parent.
-            Dim c_NaCeste As String = "(SELECT ID_Produkt, Sum(Mnozstvi_Prijem) as MJ_NaCeste FROM (SELECT     SKLAD_Produkty_Top.ID as ID_Produkt, Mnozstvi_Prijem FROM       DOKLADY_Polozky            " &
+            ' but not yet received. Like sales and demand, this is keyed by ID_Parent,
+            ' not by the item's own ID.
+            Dim c_NaCeste As String = "(SELECT ID_Produkt, Sum(Mnozstvi_Prijem) as MJ_NaCeste FROM (SELECT     SKLAD_Produkty_Top.ID_Parent as ID_Produkt, Mnozstvi_Prijem FROM       DOKLADY_Polozky            " &
                                      "INNER JOIN            SKLAD_Produkty SKLAD_Produkty_Top  ON DOKLADY_Polozky.ID_Produkt=SKLAD_Produkty_Top.ID            " &
                                      "INNER JOIN            DOKLADY ON DOKLADY_Polozky.ID_Doklad=DOKLADY.ID            " &
                                      "WHERE   ID_DruhPohybu=1 And                    " &
                                      "PrijmoutNaSklad=1 AND                    " &
                                      "PrijmutoNaSklad=0  AND                    " &
-                                     "DOKLADY.Datum>='" & Format(cStart, "dd.MM.yyyy") & " 00:00:01' AND                    " &
+                                     "DOKLADY.Datum>='" & Format(cStart, "dd.MM.yyyy") & " 00:00:00' AND                    " &
                                      "DOKLADY.Datum<='" & Format(cEnd, "dd.MM.yyyy") & " 23:59:59'  ) DTBL_ZboziNaCeste GROUP BY ID_Produkt ) DTBL_ZboziNaCeste "
             Dim c_Prodej_Pocet As String = "(SELECT ID_Produkt, Count(ID) as Pocet_Vydej FROM (SELECT     SKLAD_Produkty_Top.ID_Parent as ID_Produkt, DOKLADY_Polozky.ID FROM       DOKLADY_Polozky            " &
                                            "INNER JOIN            SKLAD_Produkty SKLAD_Produkty_Top  ON DOKLADY_Polozky.ID_Produkt=SKLAD_Produkty_Top.ID            " &
                                            "INNER JOIN            DOKLADY ON DOKLADY_Polozky.ID_Doklad=DOKLADY.ID            " &
                                            "WHERE   isnull(Je_Storno,0)=0 And                    " &
-                                           "Datum>='" & Format(cStart, "dd.MM.yyyy") & " 00:00:01' AND                    " &
+                                           "Datum>='" & Format(cStart, "dd.MM.yyyy") & " 00:00:00' AND                    " &
                                            "Datum<='" & Format(cEnd, "dd.MM.yyyy") & " 23:59:59'  ) DTBL_Prodej_Pocet GROUP BY ID_Produkt ) DTBL_Prodej_Pocet "
 
 
@@ -101,7 +101,7 @@ Public Class NavrhObjednavky
                                         "WHERE   SKLAD_Kosik.Mnozstvi_Skladem=0 And                    " &
                                         "SKLAD_Kosik.ID_Zakaznik> 0 AND                    " &
                                         "SKLAD_Kosik.Is_Deleted= 0 AND                    " &
-                                        "SKLAD_Kosik.Datum>='" & Format(cStart, "dd.MM.yyyy") & " 00:00:01' AND                    " &
+                                        "SKLAD_Kosik.Datum>='" & Format(cStart, "dd.MM.yyyy") & " 00:00:00' AND                    " &
                                         "SKLAD_Kosik.Datum<='" & Format(cEnd, "dd.MM.yyyy") & " 23:59:59'  ) DTBL_Poptavka_Orientacni GROUP BY ID_Produkt ) DTBL_Poptavka_Orientacni "
             Dim c_Poptavka_Exactly As String = "(SELECT ID_Produkt, Count(ID) as Poptavka FROM (SELECT     SKLAD_Produkty.ID_Parent as ID_Produkt, SKLAD_Kosik.ID FROM       SKLAD_Kosik            " &
                                         "INNER JOIN            SKLAD_Produkty ON SKLAD_Kosik.ID_Produkt=SKLAD_Produkty.ID            " &
@@ -109,7 +109,7 @@ Public Class NavrhObjednavky
                                         "SKLAD_Kosik.ID_Zakaznik> 0 AND                    " &
                                                 "SKLAD_Kosik.Je_Poptavka= 1 AND                    " &
                                         "SKLAD_Kosik.Is_Deleted= 0 AND                    " &
-                                        "SKLAD_Kosik.Datum>='" & Format(cStart, "dd.MM.yyyy") & " 00:00:01' AND                    " &
+                                        "SKLAD_Kosik.Datum>='" & Format(cStart, "dd.MM.yyyy") & " 00:00:00' AND                    " &
                                         "SKLAD_Kosik.Datum<='" & Format(cEnd, "dd.MM.yyyy") & " 23:59:59'  ) DTBL_Poptavka_Presna GROUP BY ID_Produkt ) DTBL_Poptavka_Presna "
 
             ' Min, max and stock are summed over all stock cards of warehouse ID 1 whose products
