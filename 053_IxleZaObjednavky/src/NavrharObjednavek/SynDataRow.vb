@@ -83,7 +83,7 @@ Public Class SynDataRow
                 mDC.Mena.Nazev = Trim(mdat(6) & "")
                 mDC.Mena.Zkratka = Trim(mdat(7) & "")
                 mDC.TypCeny = Trim(mdat(8) & "")
-                If Trim(mdat(9) & "") = 1 Then
+                If Trim(mdat(9) & "") = "1" OrElse String.Equals(Trim(mdat(9) & ""), "True", StringComparison.OrdinalIgnoreCase) Then
                     mDC.Valid = CBool(True)
                 Else
                     mDC.Valid = False
