@@ -844,7 +844,7 @@ Partial Class ObjednavkaDodavatel
         Me.nmCastkaNase.FormatString = "# ### ##0.00"
         Me.nmCastkaNase.IsCurrencyEditor = False
         Me.nmCastkaNase.Location = New System.Drawing.Point(881, 12)
-        Me.nmCastkaNase.MaskInput = "nnnnnn.nn"
+        Me.nmCastkaNase.MaskInput = "nnnnnnn.nn"
         Me.nmCastkaNase.Name = "nmCastkaNase"
         Me.nmCastkaNase.NumericType = Infragistics.Win.UltraWinEditors.NumericType.[Double]
         Me.nmCastkaNase.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
