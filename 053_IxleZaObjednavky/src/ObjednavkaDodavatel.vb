@@ -23,6 +23,7 @@ Public Class ObjednavkaDodavatel
     Private Loaded As Boolean = False
     Private iMeziskladova As Boolean = False
     Private iIDSkladZdroj As Integer = -1
+    Private Ulozeno As Boolean = False
 
     ''' <summary>
     ''' ID and AddNewMode must be set before Nacist reads them. Loaded is set last so the change
@@ -176,9 +177,11 @@ Public Class ObjednavkaDodavatel
     ''' <summary>
     ''' Writes the header back. Zakazka is cleared, and Odeslani, ID_Pripad and ID_FormaUhrady are
     ''' always written as -1. ID_Mena is always the main trading currency. Errors are reported, not
-    ''' rethrown, so callers continue as if the save succeeded.
+    ''' rethrown; Ulozeno tells callers whether the save succeeded.
     ''' </summary>
     Sub Ulozit()
+
+        Ulozeno = False
 
         Try
 
@@ -218,6 +221,9 @@ Public Class ObjednavkaDodavatel
 
             ' The closed flag is stored by a separate call after the UPDATE.
             Objednavka.Uzavreno(Me.ID) = Me.Chk_Closed.Checked
+
+            If AddNewMode Then Me.ICaptionEditForm1.Description = TemporaryCode
+            Ulozeno = True
 
         Catch ex As Exception
 
@@ -285,6 +291,7 @@ Public Class ObjednavkaDodavatel
             If MsgBoxTranslated("Objednávka není uložena. Uložit objednávku ?", vbYesNo) = vbYes Then
 
                 Ulozit()
+                If Not Ulozeno Then Return
                 ' Without this, closing with Cancel would delete the order just saved, and a later
                 ' save would draw a second final number.
                 Me.AddNewMode = False
@@ -352,6 +359,10 @@ Public Class ObjednavkaDodavatel
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If Not Ulozeno Then
+                    e.Cancel = True
+                    Return
+                End If
             Else
                 e.Cancel = True
                 Return
@@ -361,10 +372,10 @@ Public Class ObjednavkaDodavatel
             DeleteOnCancelNew()
         End If
 
-        ' This runs for every dialog result. A positive intermediary ID makes the intermediary
+        ' This acts only when closing with OK. A positive intermediary ID makes the intermediary
         ' replace the supplier directly in the database.
         Dim IDProstredniciNew As Integer = Partner.IDProstrednik(Me.ctlPartner1.IDKontakt)
-        If IDProstredniciNew > 0 Then
+        If IDProstredniciNew > 0 And Me.DialogResult = Windows.Forms.DialogResult.OK Then
             MsgBoxTranslated("Tento dodavatel se objednává přes prostředníka: " & vbNewLine & vbNewLine & "Prostředník: " &
                              Partner.Nazev(IDProstredniciNew) & vbNewLine & vbNewLine & "Dodavatel bude zaměně za prostředníka.", vbInformation)
             Objednavka.ZmenitDodavatele(CurrentConnection.mdCurrent.GetCurrentSessionInfo, Me.ID, IDProstredniciNew)
@@ -382,9 +393,9 @@ Public Class ObjednavkaDodavatel
 
         Core.NETCore.Ciselniky.Ciselnik.FillList(EnumCiselniky.ptk_MenyHranice, Me.CboMena, 2, Partner.IDCurrencyPriceList(ctlPartner1.IDKontakt), False, " ")
         Me.Synaptic_Objednavky_Vydane_Polozky1.Nacist(Me.ID, IDKontakt, Setting.SettingForMenaKurz.HlavniObchodniMena, Me.CboMena.SelectedItem.DataValue, Me.nm_Kurz.Value, iMeziskladova, iIDSkladZdroj)
-        ' The delivery term is added once as days and once as hours. For example, a 3-day term
-        ' gives now + 3 days + 3 hours.
-        Me.DT_Termin.Value = Now.AddDays(Core.NETCore.Partneri.Dodavatel.Dodavatel.DeliveryTermDays(IDKontakt)).AddHours(Core.NETCore.Partneri.Dodavatel.Dodavatel.DeliveryTermDays(IDKontakt))
+        ' The delivery term is added as days. For example, a 3-day term
+        ' gives now + 3 days.
+        Me.DT_Termin.Value = Now.AddDays(Core.NETCore.Partneri.Dodavatel.Dodavatel.DeliveryTermDays(IDKontakt))
 
     End Sub
 
