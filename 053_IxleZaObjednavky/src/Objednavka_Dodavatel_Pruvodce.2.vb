@@ -174,7 +174,7 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
             End If
 
             ' The buttons are enabled again before the new orders open. If an exception is thrown
-            ' earlier, the code jumps to the handler and skips this step.
+            ' earlier, the handler enables them instead.
             BtnCancel.Enabled = True
             BtnNext.Enabled = True
             BtnPrev.Enabled = True
@@ -199,6 +199,9 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
 
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            BtnCancel.Enabled = True
+            BtnNext.Enabled = True
+            BtnPrev.Enabled = True
         End Try
     End Sub
 
