@@ -206,6 +206,7 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
             'nast kurz
             nm_Kurz.Value = ExchangeRates.GetExchnageRate2(ExchangeRates.UsingTypes.Dodavatel, CInt(CboMena.SelectedItem.DataValue), AX_Zakaznik1.IDKontakt).exRate
         Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
@@ -223,6 +224,7 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
         Me.Cursor = Cursors.WaitCursor
         Core.NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.WaitCursor)
         Application.DoEvents()
+        Dim objednavkyReader As SqlClient.SqlDataReader = Nothing
         Try
             ' The list is rebuilt from scratch, so orders checked earlier lose their checks
             ' whenever RO is entered again or the centre filter changes.
@@ -251,7 +253,7 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
             ' This is always added, even when the centre condition is left out of the SQL. SQL
             ' Server accepts an unused parameter.
             SQLObjednavky.Parameters.AddWithValue("@IDStredisko", Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko)
-            Dim objednavkyReader As SqlClient.SqlDataReader = SQLObjednavky.ExecuteReader()
+            objednavkyReader = SQLObjednavky.ExecuteReader()
             While objednavkyReader.Read
                 ' The item key is the order ID as text, and the order number goes into Value.
                 Dim I As New Infragistics.Win.UltraWinListView.UltraListViewItem(objednavkyReader("ID").ToString)
@@ -271,6 +273,7 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
             End While
             Database.Close(objednavkyReader, SQLObjednavky)
         Catch ex As Exception
+            If objednavkyReader IsNot Nothing AndAlso Not objednavkyReader.IsClosed Then objednavkyReader.Close()
             NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
         End Try
         ' The cursor is reset after the Try, so this also runs when loading fails.
