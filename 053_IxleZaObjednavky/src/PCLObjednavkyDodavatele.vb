@@ -50,6 +50,8 @@ Public Class PCLObjednavkyDodavatele
             If DeleteItems(ID) Then
                 Comm.CommandText = "DELETE OBJEDNAVKY WHERE ID=" & ID
                 Comm.ExecuteNonQuery()
+            Else
+                Return False
             End If
 
             Return True
@@ -105,7 +107,7 @@ Public Class PCLObjednavkyDodavatele
             Return True
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
-            Return True
+            Return False
         Finally
             Core.NETCore.Database.Close(Reader, SelComm)
             Core.NETCore.Database.Close(CurComm)
@@ -134,12 +136,13 @@ Public Class PCLObjednavkyDodavatele
     Public Overrides Function OpenDialog(ID As Integer) As Boolean
         Try
 
-            Dim frm As New ObjednavkaDodavatel(ID, False)
-            If frm.ShowDialog() = DialogResult.OK Then
-                OpenDialog = True
-            Else
-                OpenDialog = False
-            End If
+            Using frm As New ObjednavkaDodavatel(ID, False)
+                If frm.ShowDialog() = DialogResult.OK Then
+                    OpenDialog = True
+                Else
+                    OpenDialog = False
+                End If
+            End Using
         Catch ex As Exception
             OpenDialog = False
         End Try
