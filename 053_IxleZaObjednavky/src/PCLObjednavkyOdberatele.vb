@@ -58,11 +58,13 @@ Public Class PCLObjednavkyOdberatele
                 If (Form.ActiveForm IsNot Nothing) Then
                     If (Form.ActiveForm.Modal) Then
                         frm.ShowDialog(Form.ActiveForm)
+                        frm.Dispose()
                     Else
                         frm.Show(Form.ActiveForm)
                     End If
                 Else
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
             End If
         Catch ex As Exception
@@ -84,11 +86,13 @@ Public Class PCLObjednavkyOdberatele
                 If (Form.ActiveForm IsNot Nothing) Then
                     If (Form.ActiveForm.Modal) Then
                         frm.ShowDialog(Form.ActiveForm)
+                        frm.Dispose()
                     Else
                         frm.Show(Form.ActiveForm)
                     End If
                 Else
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
             End If
             Open = True
