@@ -91,7 +91,7 @@ Public Class Polozka_Jine
 
                 TxtPoznamka.Text = Trim(dr("Poznamka") & "")
             Else
-                Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+                Ixleza.Controls.UI.MsgboxTranslated("Položka nebyla nalezena.", MsgBoxStyle.OkOnly, Nothing, "")
             End If
             Database.Close(dr, cmd)
         Catch e As System.Exception
@@ -141,7 +141,7 @@ Public Class Polozka_Jine
 
     Private Sub btnCiselnikMJ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCiselnikMJ.Click
         Dim Ciselnik As New Core.Ciselniky.Ciselnik()
-        Dim rCNT As CoreOld.structure_CntrResponse = Ciselnik.GetCiselnik(20, CInt(Val(cboMJednotky.SelectedItem.DataValue)), Me, "")
+        Dim rCNT As CoreOld.structure_CntrResponse = Ciselnik.GetCiselnik(20, If(cboMJednotky.SelectedItem Is Nothing, -1, CInt(Val(cboMJednotky.SelectedItem.DataValue))), Me, "")
 
         ' When cn_ID is -1 the list is left unchanged.
         If rCNT.cn_ID <> -1 Then
