@@ -92,8 +92,8 @@ Partial Public Class Polozka_Zbozi
         End Try
     End Sub
     Private Sub Ulozit()
+        Dim cmd As SqlClient.SqlCommand = Nothing
         Try
-            Dim cmd As SqlClient.SqlCommand
 
             With Me
                 ' UPDATE only, so the row must already exist. A new line is created before this
@@ -130,9 +130,10 @@ Partial Public Class Polozka_Zbozi
                 cmd.Parameters.AddWithValue("@Cizi_Prefix", Me.[Polozka_Minicross1].Prefix & "")
                 cmd.ExecuteNonQuery()
             End With
-            Database.Close(cmd)
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            If cmd IsNot Nothing Then Database.Close(cmd)
         End Try
     End Sub
 
