@@ -252,7 +252,7 @@ Public Class Synaptic_Objednavky_Navrh
                 ' The cell is compared with the enum member's name, so the TypCeny_ column has to
                 ' hold that name as text. A matching row gets a white-to-PeachPuff gradient on
                 ' that supplier's price cell.
-                If e.Row.Cells.Item(CStr(Navrh.Vyrobci.Item(ID).ID) & DYN_Cols.ColKeys.TypCeny_.ToString).Value = TypCeny.zCeniku.ToString Then
+                If e.Row.Cells.Item(CStr(Navrh.Vyrobci.Item(ID).ID) & DYN_Cols.ColKeys.TypCeny_.ToString).Value & "" = TypCeny.zCeniku.ToString Then
                     e.Row.Cells.Item(CStr(Navrh.Vyrobci.Item(ID).ID) & DYN_Cols.ColKeys.Cena_.ToString).Appearance.BackColor = Drawing.Color.White
                     e.Row.Cells.Item(CStr(Navrh.Vyrobci.Item(ID).ID) & DYN_Cols.ColKeys.Cena_.ToString).Appearance.BackColor2 = Drawing.Color.PeachPuff
                     e.Row.Cells.Item(CStr(Navrh.Vyrobci.Item(ID).ID) & DYN_Cols.ColKeys.Cena_.ToString).Appearance.BackGradientStyle = Infragistics.Win.GradientStyle.Horizontal
@@ -317,7 +317,7 @@ Public Class Synaptic_Objednavky_Navrh
                     If e.NewValue = CheckState.Unchecked Then
                         Grd.DisplayLayout.Bands(0).Columns(col).Hidden = True
                     Else
-                        Grd.DisplayLayout.Bands(0).Columns(col).Hidden = False
+                        Grd.DisplayLayout.Bands(0).Columns(col).Hidden = IsDodHidden(CInt(Grd.DisplayLayout.Bands(0).Columns(col).Tag))
                     End If
                 End If
             Next
@@ -326,6 +326,12 @@ Public Class Synaptic_Objednavky_Navrh
         End Try
     End Sub
     Private Function IsDodHidden(ByVal Dod As Integer) As Boolean
+        Dim i As Integer
+        For i = 0 To LstVyrobci.Items.Count - 1
+            If CStr(LstVyrobci.Items.Item(i).Tag) = CStr(Dod) Then
+                Return Not LstVyrobci.Items.Item(i).Checked
+            End If
+        Next
         Return False
     End Function
     Private Sub LstVyrobci_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles LstVyrobci.ItemCheck
@@ -334,9 +340,9 @@ Public Class Synaptic_Objednavky_Navrh
             ' Only columns from index 12 onward are scanned. The per-supplier columns must
             ' therefore sit after the first twelve columns of the table, and anything placed
             ' before index 12 is never shown or hidden from here. A column belongs to the supplier
-            ' when its key contains the supplier ID as text anywhere.
+            ' when its Tag holds the supplier ID.
             For col = 12 To Grd.DisplayLayout.Bands(0).Columns.Count - 1
-                If InStr(Grd.DisplayLayout.Bands(0).Columns(col).Key, CStr(LstVyrobci.Items.Item(e.Index).Tag)) Then
+                If CStr(Grd.DisplayLayout.Bands(0).Columns(col).Tag) = CStr(LstVyrobci.Items.Item(e.Index).Tag) Then
                     ' ItemCheck is raised before Checked changes, so the supplier's new state has
                     ' to be read from e.NewValue. The other list's Checked values are read as they
                     ' are now.
