@@ -611,10 +611,10 @@ Public Class Synaptic_Objednavky_Vydane_Polozky
                             Core.NETCore.Objednavky.Dodavatele.Polozka.TerminDodani(Row.Cells("ID").Value) = F.DT_Termin.Value
                         Next
                         Grd.RefreshRowsSelected()
-                        If Not F Is Nothing Then
-                            F.Dispose()
-                            F = Nothing
-                        End If
+                    End If
+                    If Not F Is Nothing Then
+                        F.Dispose()
+                        F = Nothing
                     End If
 
                 Case "MoveToNewOrder"
@@ -634,7 +634,7 @@ Public Class Synaptic_Objednavky_Vydane_Polozky
                         Dim IDMena As Integer = Core.NETCore.Partneri.Partner.IDCurrency(IDPartner)
                         ' The new order is created before any item is checked. This is why it must
                         ' be deleted again when nothing moves.
-                        Dim IDOrder As Integer = Core.NETCore.Objednavky.Dodavatele.Objednavka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDPartner, iIDMena, Core.Shared.WorldRegions.ExchangeRates.GetExchnageRate2(Core.Shared.WorldRegions.ExchangeRates.UsingTypes.Buy, IDMena, -1).exRateBuy, "")
+                        Dim IDOrder As Integer = Core.NETCore.Objednavky.Dodavatele.Objednavka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDPartner, IDMena, Core.Shared.WorldRegions.ExchangeRates.GetExchnageRate2(Core.Shared.WorldRegions.ExchangeRates.UsingTypes.Buy, IDMena, -1).exRateBuy, "")
 
                         Dim ZmenenoPoloziek As Integer = 0
                         For Each Row As UltraGridRow In Grd.Selected.Rows
