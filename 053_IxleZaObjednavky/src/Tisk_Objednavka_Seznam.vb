@@ -38,6 +38,7 @@ Public Class Tisk_Objednavka_Seznam
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
         iIDKontakt = IDKontakt
+        SetTitle()
         Nacist()
     End Sub
 
@@ -83,7 +84,7 @@ Public Class Tisk_Objednavka_Seznam
         ' sends nothing.
         If chkSendByEmail.Checked = True And Trim(txtEmailAdress.Text & "") <> "" Then
             Dim FilePDF As String = ""
-            If iIDKontakt < 0 Then
+            If iIDKontakt < 1 Then
                 FilePDF = Core.Printing.Print.CreatePDF(CboDokument.SelectedItem.DataValue, Format(DT_Od.Value, "yyyy-MM-dd").ToString & " 00:00:00", Format(DT_Do.Value, "yyyy-MM-dd").ToString & " 23:59:59", Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko, "", "", Core.Printing.Enums.QryType.JinyTyp, "Seznam")
             Else
                 FilePDF = Core.Printing.Print.CreatePDF(CboDokument.SelectedItem.DataValue, Format(DT_Od.Value, "yyyy-MM-dd").ToString & " 00:00:00", Format(DT_Do.Value, "yyyy-MM-dd").ToString & " 23:59:59", Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko, iIDKontakt.ToString, "", Core.Printing.Enums.QryType.JinyTyp, "Seznam")
