@@ -16,12 +16,13 @@ Public Class Tisk_ProformaDL
     Private Sub Nacist()
         'NACTENI DOKUMENTU
         Try
-            ' Document list for the combo. If loading fails, the error is swallowed and the combo
+            ' Document list for the combo. If loading fails, the error is reported and the combo
             ' stays empty.
             Core.Printing.UI.GetList_AvailableDocs(1039921, CboDokument, 0, False, True)
             System.Windows.Forms.Application.DoEvents()
 
-        Catch
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
 
@@ -241,7 +242,7 @@ Public Class Tisk_ProformaDL
             SaveProformaDL()
             Core.Printing.Print.NahledTisk(CboDokument.SelectedItem.DataValue, iIDObjednavka, "", "", "", _
                                               "", CboTiskarna.SelectedItem.DisplayText, _
-                                              Core.Printing.Enums.QryType.Selection, "Objednávka seznam")
+                                              Core.Printing.Enums.QryType.Proforma, "Proforma DL")
         Catch
             Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
@@ -257,7 +258,12 @@ Public Class Tisk_ProformaDL
     Private Sub Tisk_ProformaDL_OnPrintForm() Handles Me.OnPrintForm
         ' At least one item must be checked. On success the form closes with OK.
         If lstPolozky.CheckedItems.Count > 0 Then
-            Print()
+            Try
+                Print()
+            Catch
+                Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+                Exit Sub
+            End Try
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Else
