@@ -194,8 +194,8 @@ Public Class Vazby_Objednavky_Dodavatele
         If MsgBoxTranslated("Opravdu si přejete odstranit vybrané záznamy?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
 
         ' Each link is deleted by its own command, with no shared transaction. If one delete
-        ' throws, the earlier ones stay deleted, and the loop ends before OdEdit and the reload
-        ' run.
+        ' throws, the earlier ones stay deleted, and the loop ends before OdEdit; the toolbar handler
+        ' then reports the error and reloads the list.
         For i As Integer = 0 To (Grd.Selected.Rows.Count - 1)
             Dim cmd As New SqlClient.SqlCommand("DELETE OBJEDNAVKY_Polozky_Vazby WHERE ID=@ID", Core.NETCore.Database.Connection)
             cmd.Parameters.AddWithValue("@ID", Grd.Selected.Rows(i).Cells("ID").Value)
@@ -229,6 +229,8 @@ Public Class Vazby_Objednavky_Dodavatele
                     Core.NETCore.Objednavky.Dodavatele.Objednavka.GetInterface.Open(DirectCast(CObj(Me.ParentForm), Ixleza.Controls.IForm), CInt(Grd.Selected.Rows(0).Cells("ID_Objednavka").Value))
             End Select
         Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Nacist()
         End Try
     End Sub
 
