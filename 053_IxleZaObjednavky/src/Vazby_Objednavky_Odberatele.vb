@@ -395,8 +395,8 @@ Public Class Vazby_Objednavky_Odberatele
     ''' <remarks></remarks>
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
 
-        ' Exceptions from any tool, including delete and open order, are swallowed here without a
-        ' message.
+        ' Exceptions from any tool, including delete and open order, are reported here through the
+        ' error handler.
         Try
 
             Select Case e.Tool.Key
@@ -413,6 +413,8 @@ Public Class Vazby_Objednavky_Odberatele
             End Select
 
         Catch ex As Exception
+            ' Chyba
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
 
     End Sub
