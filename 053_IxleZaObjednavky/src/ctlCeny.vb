@@ -213,6 +213,7 @@ Public Class ctlCeny
         MyCMD.Connection = Core.NETCore.Database.Connection
 
         Dim MyRS As SqlDataReader = Nothing
+        Loaded = False
         Try
 
             MyCMD.CommandText = "SELECT * FROM OBJEDNAVKY_Polozky where ID=" & IDPolozka
@@ -266,6 +267,7 @@ Public Class ctlCeny
     End Sub
     Public Sub Ulozit(ByVal IDPolozka As Integer)
         Dim MyCMD As New SqlCommand
+        Dim Saved As Boolean = False
         MyCMD.Connection = Core.NETCore.Database.Connection
 
         Try
@@ -342,9 +344,9 @@ Public Class ctlCeny
                 CenaMJPosDPH = Math.Round(CenaMJPo * (1 + DPHSazba / 100), Ixleza.Controls.UI.CurrencyDigits)
                 CenaCelPosDPH = CenaMJPosDPH * Mnozstvi
 
-                CenaMJPred = Math.Round(IIf(ExRateDivide = False, CenaMJ / iKurz, CenaMJ * iKurz), Ixleza.Controls.UI.CurrencyDigits) 'přepocet do cizí ceny
+                CenaMJPred = Math.Round(IIf(ExRateDivide = False, CenaMJ / Kurz, CenaMJ * iKurz), Ixleza.Controls.UI.CurrencyDigits) 'přepocet do cizí ceny
                 CenaCelPred = CenaMJPred * Mnozstvi
-                CenaMJPoPred = Math.Round(IIf(ExRateDivide = False, CenaMJPo / iKurz, CenaMJPo * iKurz), Ixleza.Controls.UI.CurrencyDigits) 'přepocet do cizí ceny
+                CenaMJPoPred = Math.Round(IIf(ExRateDivide = False, CenaMJPo / Kurz, CenaMJPo * iKurz), Ixleza.Controls.UI.CurrencyDigits) 'přepocet do cizí ceny
                 CenaCelPoPred = CenaMJPoPred * Mnozstvi
 
                 CenaMJsDPHPred = Math.Round(CenaMJPred * (1 + DPHSazba / 100), Ixleza.Controls.UI.CurrencyDigits)
@@ -354,7 +356,7 @@ Public Class ctlCeny
                 CenaCelPosDPHPred = CenaMJPosDPHPred * Mnozstvi
 
                 Sleva = nm_Celkem_PredSlevou_BezDPH.Value - nm_Celkem_PoSleve_BezDPH.Value
-                SlevaCizi = IIf(ExRateDivide = False, Sleva / iKurz, Sleva * iKurz) 'přepocet do cizí ceny
+                SlevaCizi = IIf(ExRateDivide = False, Sleva / Kurz, Sleva * iKurz) 'přepocet do cizí ceny
             End If
 
             Dim DPH_MJ, DPH_Celkem, DPH_MJ_Cizi, DPH_Celkem_Cizi As Double
@@ -385,6 +387,7 @@ Public Class ctlCeny
                          & " WHERE " _
                          & "      ID=" & IDPolozka
                 .ExecuteNonQuery()
+                Saved = True
             End With
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
@@ -392,12 +395,14 @@ Public Class ctlCeny
             Core.NETCore.Database.Close(MyCMD)
 
             'ChangeLog
-            Using logger As New Core.NETCore.ChangeLog.Logger(iIDPolozka, Core.NETCore.ChangeLog.Enums.RecordTypes.Doklady_Vydane_Polozky)
-                logger.Add(Core.NETCore.ChangeLog.Enums.RecordChangeValueType.Numeric, BckCustomerPriceUnit, nm_MJ_PoSleve_BezDPH.Value, Ixleza.Controls.TSaver.TranslateObject("PC"))
-                logger.Add(Core.NETCore.ChangeLog.Enums.RecordChangeValueType.Numeric, BckEndPriceUnit, nm_MJ_PredSlevou_BezDPH.Value, Ixleza.Controls.TSaver.TranslateObject("MOC"))
+            If Saved Then
+                Using logger As New Core.NETCore.ChangeLog.Logger(iIDPolozka, Core.NETCore.ChangeLog.Enums.RecordTypes.Doklady_Vydane_Polozky)
+                    logger.Add(Core.NETCore.ChangeLog.Enums.RecordChangeValueType.Numeric, BckCustomerPriceUnit, nm_MJ_PoSleve_BezDPH.Value, Ixleza.Controls.TSaver.TranslateObject("PC"))
+                    logger.Add(Core.NETCore.ChangeLog.Enums.RecordChangeValueType.Numeric, BckEndPriceUnit, nm_MJ_PredSlevou_BezDPH.Value, Ixleza.Controls.TSaver.TranslateObject("MOC"))
 
-                logger.SaveLog()
-            End Using
+                    logger.SaveLog()
+                End Using
+            End If
         End Try
 
     End Sub
