@@ -122,8 +122,30 @@ Public Class ctlCommitReleaseByCustomer
                 End If
             Next
 
+            If ListofCommited = "" Then Exit Sub
+
             'Release N
             Disposer.CommandText = "
+ DECLARE @Polozky TABLE (ID bigint) 
+ INSERT INTO  @Polozky 
+ SELECT       DISTINCT Polozky.ID 
+ FROM         OBJEDNAVKY WITH (NOLOCK)  
+ JOIN         (SELECT ID, ID_Objednavka, isnull(Mnozstvi,0.0) - isnull(Mnozstvi_Dodano,0.0) - isnull(Mnozstvi_Zruseno,0.0) - isnull(Mnozstvi_expedovat,0.0) ZbyvaDodat, ID_Produkt FROM  OBJEDNAVKY_Polozky with (nolock)) Polozky ON Polozky.id_Objednavka=OBJEDNAVKY.ID 
+ LEFT JOIN    SKLAD_Produkty WITH (NOLOCK) ON SKLAD_Produkty.ID = Polozky.ID_Produkt 
+ LEFT JOIN    (SELECT IDPolozka, count(*) AS Pocet FROM OBJEDNAVKY_Polozky_Release WITH (NOLOCK) WHERE DateCommited IS NULL GROUP BY IDPolozka) OBJEDNAVKY_Polozky_Release ON OBJEDNAVKY_Polozky_Release.IDPolozka = Polozky.ID 
+ LEFT JOIN    SYSTEM_Kontakty WITH (NOLOCK) ON SYSTEM_Kontakty.ID = OBJEDNAVKY.ID_Kontakt 
+ LEFT JOIN    SYSTEM_Kontakty SYSTEM_Kontakty2 WITH (NOLOCK) ON SYSTEM_Kontakty2.ID = OBJEDNAVKY.ID_Prijemce 
+ LEFT JOIN    OBJEDNAVKY_Polozky_TransportPrepare WITH (NOLOCK) ON OBJEDNAVKY_Polozky_TransportPrepare.IDPolozkaObjednavky = Polozky.ID 
+ WHERE        OBJEDNAVKY.Datum>='16.07.2011 12:42:33' 
+            AND OBJEDNAVKY.ID_Typ=1 
+            AND OBJEDNAVKY.ID_Stredisko in (SELECT " & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko & " UNION SELECT  ID_Stredisko_Pripojene FROM PROVOZOVNY_PripojeneStrediska WHERE ID_Stredisko=" & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko & ") 
+            AND isnull(OBJEDNAVKY.Termin,GetDate())<= dateadd(minute , (datepart(minute,getdate()) * -1) + 59 , DateAdd(hour,  (datepart(hour,getdate()) * -1) +23,GetDate())) 
+            AND Polozky.id is not null 
+            AND Polozky.ZbyvaDodat > 0 
+            AND ISNULL(OBJEDNAVKY_Polozky_Release.Pocet, 0) > 0 
+            AND Datum>=" & Database.cSQLDat(Now.AddDays(Setting.SettingForObjednavky.DobaPlatnostiObjednavky * -1)) & " 
+            AND isnull(ID_OdeslaniZpusob,-1) != " & 500 & " 
+            AND SYSTEM_Kontakty.ID IN (" & ListofCommited & ") 
  UPDATE       OBJEDNAVKY_Polozky_Release 
  SET          MNOZSTVI = dtbl.MnozstviPripravene 
  FROM         OBJEDNAVKY_Polozky_Release 
@@ -150,6 +172,7 @@ Public Class ctlCommitReleaseByCustomer
               WHERE       rel.DateCommited is null  
  		                AND rel.IDRelease is not null 
  		                AND o.ID_Kontakt in (" & ListofCommited & ") 
+ 		                AND op.ID IN (SELECT ID FROM @Polozky) 
               ) dtbl on dtbl.IDRelease = OBJEDNAVKY_Polozky_Release.ID 
  "
 
@@ -182,6 +205,7 @@ Public Class ctlCommitReleaseByCustomer
               WHERE       rel.DateCommited is null  
  		                AND rel.IDRelease is not null 
  		                AND o.ID_Kontakt IN (" & ListofCommited & ") 
+ 		                AND op.ID IN (SELECT ID FROM @Polozky) 
               ) 
  "
 
@@ -216,6 +240,7 @@ Public Class ctlCommitReleaseByCustomer
  			                ) rel on rel.IDPOLOZKA = op.ID 
               WHERE       rel.Mnozstvi IS NOT NULL 
  		                AND o.ID_Kontakt IN (" & ListofBackOrdered & ") 
+ 		                AND op.ID IN (SELECT ID FROM @Polozky) 
               ) dtbl on dtbl.ID = OBJEDNAVKY_Polozky.ID 
  "
             End If
@@ -249,6 +274,7 @@ Public Class ctlCommitReleaseByCustomer
               WHERE       rel.DateCommited is null  
 		                AND rel.IDRelease is not null 
 		                AND o.ID_Kontakt IN (" & ListofCommited & ") 
+		                AND op.ID IN (SELECT ID FROM @Polozky) 
               ) 
  "
 
