@@ -97,6 +97,7 @@ Public Class ctlCommitReleaseByOrder
                     id_partneri_bo = id_partneri_bo & IIf(id_partneri_bo <> "", ", ", "") & Grd.SelectedIDs.Item(i).ToString
                 End If
             Next
+            If ids = "" Then Exit Sub
 
             ' Sets each uncommitted release quantity to the total prepared for transport. A
             ' release with no transport preparation becomes 0.
@@ -173,7 +174,7 @@ Public Class ctlCommitReleaseByOrder
                 SQL_Command.CommandText &=
 " 
  UPDATE       OBJEDNAVKY_Polozky 
- SET          OBJEDNAVKY_Polozky.Mnozstvi_Zruseno = OBJEDNAVKY_Polozky.Mnozstvi - OBJEDNAVKY_Polozky.Mnozstvi_Dodano - dtbl.MnozstviCommited 
+ SET          OBJEDNAVKY_Polozky.Mnozstvi_Zruseno = OBJEDNAVKY_Polozky.Mnozstvi - isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano, 0.0) - dtbl.MnozstviCommited 
  FROM         OBJEDNAVKY_Polozky 
  INNER JOIN   ( 
               SELECT      op.ID, 
