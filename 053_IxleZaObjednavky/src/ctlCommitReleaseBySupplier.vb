@@ -96,12 +96,26 @@ Public Class ctlCommitReleaseBySupplier
             ' This key must match the ButtonTool key set in the designer.
             Case "Commit"
                 CommitRelease()
+                Nacist()
                 ' Refresh only repaints the control. The grid rows change only when Nacist runs.
                 Me.Refresh()
         End Select
     End Sub
 #End Region
 #Region " Commit release "
+    ''' <summary>
+    ''' Order conditions of the list in Nacist, for the order alias o below.
+    ''' </summary>
+    Private Function PodminkyObjednavky() As String
+        Return "" & _
+          vbCrLf & "		                AND o.Datum>='16.07.2011 12:42:33' " & _
+          vbCrLf & "		                AND o.ID_Typ=1 " & _
+          vbCrLf & "		                AND o.ID_Stredisko in (SELECT " & mdCurrent.GetCurrentSessionInfo.IDStredisko & " UNION SELECT  ID_Stredisko_Pripojene FROM PROVOZOVNY_PripojeneStrediska WHERE ID_Stredisko=" & mdCurrent.GetCurrentSessionInfo.IDStredisko & ") " & _
+          vbCrLf & "		                AND isnull(o.Termin,GetDate())<= dateadd(minute , (datepart(minute,getdate()) * -1) + 59 , DateAdd(hour,  (datepart(hour,getdate()) * -1) +23,GetDate())) " & _
+          vbCrLf & "		                AND o.Datum>=" & cSQLDat(Now.AddDays(Setting.SettingForObjednavky.DobaPlatnostiObjednavky * -1)) & " " & _
+          vbCrLf & "		                AND isnull(o.ID_OdeslaniZpusob,-1) != " & 500 & " "
+    End Function
+
     ''' <summary>
     ''' Runs three UPDATE statements as one batch, in this order. Each one selects releases by
     ''' DateCommited IS NULL, so the release commit must come last. If it ran earlier, the quantity
@@ -116,12 +130,14 @@ Public Class ctlCommitReleaseBySupplier
 
             ' Joins the selected IDs into a list for the IN clauses, for example "12, 15, 20".
             For ii As Integer = 0 To Grd.SelectedIDs.Count - 1
+                If Convert.ToString(Grd.SelectedIDs(ii)) = "" Then Continue For
                 vIDDodavateleRozdeleni &= If(vIDDodavateleRozdeleni <> "", ", " & Grd.SelectedIDs(ii).ToString, Grd.SelectedIDs(ii).ToString)
             Next
+            If vIDDodavateleRozdeleni = "" Then Exit Sub
 
             ' Sets each release quantity to the sum of its transport preparations. A release of 10
             ' with preparations of 4 and 3 becomes 7. A release with no preparation becomes 0.
-            com.CommandText = "" & _
+            com.CommandText = "SET XACT_ABORT ON; BEGIN TRAN " & _
               vbCrLf & " UPDATE       OBJEDNAVKY_Polozky_Release " & _
               vbCrLf & " SET          MNOZSTVI = dtbl.MnozstviPripravene " & _
               vbCrLf & " FROM         OBJEDNAVKY_Polozky_Release " & _
@@ -147,7 +163,7 @@ Public Class ctlCommitReleaseBySupplier
               vbCrLf & "                          ) tp on tp.IDPolozkaRelease = rel.IDRelease " & _
               vbCrLf & "              WHERE       rel.DateCommited is null  " & _
               vbCrLf & " 		                AND rel.IDRelease is not null " & _
-              vbCrLf & " 		                AND sk.ID_Dodavatel in (" & vIDDodavateleRozdeleni & ") " & _
+              vbCrLf & " 		                AND sk.ID_Dodavatel in (" & vIDDodavateleRozdeleni & ") " & PodminkyObjednavky() & _
               vbCrLf & "              ) dtbl on dtbl.IDRelease = OBJEDNAVKY_Polozky_Release.ID " & _
               vbCrLf & " "
             ' Marks every transport preparation of the still uncommitted releases of the selected
@@ -179,7 +195,7 @@ Public Class ctlCommitReleaseBySupplier
               vbCrLf & "                          ) tp on tp.IDPolozkaRelease = rel.IDRelease " & _
               vbCrLf & "              WHERE       rel.DateCommited is null  " & _
               vbCrLf & " 		                AND rel.IDRelease is not null " & _
-              vbCrLf & " 		                AND sk.ID_Dodavatel IN (" & vIDDodavateleRozdeleni & ") " & _
+              vbCrLf & " 		                AND sk.ID_Dodavatel IN (" & vIDDodavateleRozdeleni & ") " & PodminkyObjednavky() & _
               vbCrLf & "              ) " & _
               vbCrLf & " "
             ' Commits the releases last. After this, the statements above and the list in Nacist
@@ -211,9 +227,10 @@ Public Class ctlCommitReleaseBySupplier
               vbCrLf & "                          ) tp on tp.IDPolozkaRelease = rel.IDRelease " & _
               vbCrLf & "              WHERE       rel.DateCommited is null  " & _
               vbCrLf & "		                AND rel.IDRelease is not null " & _
-              vbCrLf & "		                AND sk.ID_Dodavatel IN (" & vIDDodavateleRozdeleni & ") " & _
+              vbCrLf & "		                AND sk.ID_Dodavatel IN (" & vIDDodavateleRozdeleni & ") " & PodminkyObjednavky() & _
               vbCrLf & "              ) " & _
               vbCrLf & " "
+            com.CommandText &= " COMMIT TRAN "
             com.CommandTimeout = 600
 
             com.ExecuteNonQuery()
