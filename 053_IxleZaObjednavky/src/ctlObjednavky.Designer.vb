@@ -227,7 +227,7 @@ Partial Class ctlObjednavky
         Appearance30.Image = My.Resources.Resources.Document_Configuration
         ButtonToolR.SharedPropsInternal.AppearancesSmall.Appearance = Appearance30
         ButtonToolR.SharedPropsInternal.Caption = "Realizace objednávek"
-        ButtonToolR.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.Ins
+        ButtonToolR.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.None
         ButtonToolR.SharedPropsInternal.Tag = "<LS:379#>"
         PopupMenuTool4.SharedPropsInternal.Caption = "Možnosti"
         PopupMenuTool4.SharedPropsInternal.DisplayStyle = Infragistics.Win.UltraWinToolbars.ToolDisplayStyle.TextOnlyInMenus
