@@ -46,12 +46,7 @@ Partial Public Class ctlStructure
             ' ExecuteReader never runs.
             Dim dr As SqlDataReader = Nothing
 
-            ' The tag is set to 1 before the query runs, so later expands of this node skip the
-            ' load even if this attempt throws.
             Try
-
-                'lock
-                ndtop.Tag = 1
 
                 'naplnim fields
                 cmd.CommandText = "SELECT          SKLAD_CIS_Sortimenty.ID," & _
@@ -127,6 +122,9 @@ Partial Public Class ctlStructure
                     End If
 
                 End While
+
+                'lock
+                ndtop.Tag = 1
 
             Catch ex As Exception
                 ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
