@@ -609,9 +609,6 @@ Partial Public Class ctlStruktura
             Dim NewGroupNode As UltraTreeNode
             Dim ParentKod As UltraTreeNode
             Dim Filtrovat As Boolean = True
-            ' The node is marked before the query runs, so a failed load is not retried on the
-            ' next expand. Only a full rebuild, which makes new nodes, clears the mark.
-            ndtop.Tag = 1
             ' The derived table lists the subgroups of this group, and Val("3_L1") = 3 picks group
             ' 3. A subgroup without sortiments gives a row with a NULL sortiment ID, and "ID > 0"
             ' drops it, because NULL > 0 is not true.
@@ -645,6 +642,7 @@ Partial Public Class ctlStruktura
                     End If
                 End If
             End While
+            ndtop.Tag = 1
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
