@@ -771,4 +771,16 @@ Public Class PartneriTests
             System.IO.File.Delete(Soubor)
         End Try
     End Sub
+
+    ''' <summary>The EDI settings (btnEDI) keep the service address as typed, capitals in its path and query included.</summary>
+    <Fact>
+    Public Sub KartaPartnera_EdiServiceAddressKeptAsTyped()
+        Dim Karta = KartaZeSeznamu(NewPartner("Test 046 EDI adresa", 1))
+        Const Adresa = "https://edi.example.cz/Web2/Sluzba.asmx?Klic=AbC"
+        Dim Precteno = ""
+        Assert.Empty(Znovu(Of frmEDIConfig)(Sub() Klik(Find(Of Control)(Karta, "btnEDI")),
+                                            Sub(f) Find(Of Control)(f, "txtWEB2Url").Text = Adresa, "btnAccept",
+                                            Sub(f) Precteno = Find(Of Control)(f, "txtWEB2Url").Text))
+        Assert.Equal(Adresa, Precteno)
+    End Sub
 End Class
