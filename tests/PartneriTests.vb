@@ -42,12 +42,14 @@ Public Class PartneriTests
             Value("DELETE FROM " & t & " WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE ID_Kontakt" & Ours & ")")
         Next
         For Each t In {"DOKLADY WHERE ID_Kontakt", "SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID", "SYSTEM_Kontakty_CislaUctu WHERE KontaktID", "SYSTEM_Kontakty_Settings WHERE IDPartner", "SYSTEM_Kontakty_SettingsOrder WHERE IDPartner", "GLOBAL_Tasks WHERE LIC_IDPartner",
-                       "SYSTEM_Kontakty_BonusPoints WHERE ID_Partner", "SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner", "SYSTEM_Kontakty_CRM_Session WHERE IDKontakt", "SYSTEM_Kontakty_Indivceny WHERE ID_Kontakt", "SYSTEM_Kontakty_EDISettings WHERE IDPartner"}
+                       "SYSTEM_Kontakty_BonusPoints WHERE ID_Partner", "SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner", "SYSTEM_Kontakty_CRM_Session WHERE IDKontakt", "SYSTEM_Kontakty_Indivceny WHERE ID_Kontakt", "SYSTEM_Kontakty_EDISettings WHERE IDPartner",
+                       "GLOBAL_CHL_SYSTEM_Kontakty_Slevy WHERE ID_Zakaznik"}
             Value("DELETE FROM " & t & Ours)
         Next
         Value("DELETE FROM a_Ciselnik WHERE Val_1 LIKE N'Test 046%'")
         Value("DELETE FROM SYSTEM_KONTAKTY_Slozky WHERE Nazev LIKE N'Test 046%'")
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi='T046C'")
+        Value("DELETE FROM SKLAD_CIS_Sortimenty WHERE Nazev LIKE N'Test 046%'; DELETE FROM SKLAD_CIS_ProduktoveSkupiny WHERE Nazev LIKE N'Test 046%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%' OR ID_Centraly IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%')")
         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Assembly Is GetType(frmPartneri).Assembly).ToList
             f.Dispose()
@@ -782,5 +784,20 @@ Public Class PartneriTests
                                             Sub(f) Find(Of Control)(f, "txtWEB2Url").Text = Adresa, "btnAccept",
                                             Sub(f) Precteno = Find(Of Control)(f, "txtWEB2Url").Text))
         Assert.Equal(Adresa, Precteno)
+    End Sub
+
+    ''' <summary>The discount history (frmSlevyZmeny) names a discount set on a sortiment by its group, subgroup and sortiment.</summary>
+    <Fact>
+    Public Sub SlevyZmeny_SortimentShownWithItsGroupAndSubgroup()
+        Dim P = NewPartner("Test 046 Historie slev")
+        Dim Skupina = CInt(Sql("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Level, Nazev) VALUES (1, N'Test 046 Brzdy'); SELECT SCOPE_IDENTITY()"))
+        Dim Podskupina = CInt(Sql("INSERT INTO SKLAD_CIS_ProduktoveSkupiny (ID_Parent, ID_Level, Nazev) VALUES (@P0, 2, N'Test 046 Kotouče'); SELECT SCOPE_IDENTITY()", Skupina))
+        Dim Sortiment = CInt(Sql("INSERT INTO SKLAD_CIS_Sortimenty (Nazev, ID_Skupina) VALUES (N'Test 046 Přední', @P0); SELECT SCOPE_IDENTITY()", Podskupina))
+        Dim Zmena = CInt(Sql("INSERT INTO GLOBAL_CHL_SYSTEM_Kontakty_Slevy (ID_Zakaznik, ID_Skupina, ID_Skupina_Typ, ChangeIDType, ChangeDate) VALUES (@P0, @P1, 3, 1, getdate()); SELECT SCOPE_IDENTITY()", P, Sortiment))
+        Using F As New frmSlevyZmeny(P)
+            F.Show()
+            Application.DoEvents()
+            Assert.Equal("Test 046 Brzdy\Test 046 Kotouče\Test 046 Přední", Rows(Find(Of Core.IxleZaGrid)(F, "Grd"), "ID", Zmena).Single.Cells("Skupina").Value)
+        End Using
     End Sub
 End Class
