@@ -800,4 +800,18 @@ Public Class PartneriTests
             Assert.Equal("Test 046 Brzdy\Test 046 Kotouče\Test 046 Přední", Rows(Find(Of Core.IxleZaGrid)(F, "Grd"), "ID", Zmena).Single.Cells("Skupina").Value)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The TecDoc vehicle picker (frmVozidloTecDoc) shows the stored vehicle's manufacturer, model and engine picked;
+    ''' for a vehicle with none it lists the manufacturers of passenger cars.
+    ''' </summary>
+    <Fact>
+    Public Sub VozidloTecDoc_StoredVehicleShownPicked()
+        Using F As New frmVozidloTecDoc(-1, -1, -1, -1)
+            Assert.Contains("ŠKODA", Find(Of Infragistics.Win.UltraWinListView.UltraListView)(F, "lstCarManufacturers").Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).Select(Function(i) CStr(i.Value)))
+        End Using
+        Using F As New frmVozidloTecDoc(1, 9101, 9201, 9301)
+            Assert.Equal({"ŠKODA", "Octavia II (1Z3) (06.2004 -  05.2013)", "1.6 TDI (105hp/77kw,  CAYC)"}, {"btnVyrobce", "btnModel", "btnMotor"}.Select(Function(b) Find(Of Control)(F, b).Text))
+        End Using
+    End Sub
 End Class
