@@ -814,4 +814,19 @@ Public Class PartneriTests
             Assert.Equal({"ŠKODA", "Octavia II (1Z3) (06.2004 -  05.2013)", "1.6 TDI (105hp/77kw,  CAYC)"}, {"btnVyrobce", "btnModel", "btnMotor"}.Select(Function(b) Find(Of Control)(F, b).Text))
         End Using
     End Sub
+
+    ''' <summary>The synchronisation settings (frmSyncConfig) offer the settings of the one supplier selected (ManageSupplier).</summary>
+    <Fact>
+    Public Sub SyncConfig_SettingsOfTheSelectedSupplierOffered()
+        Dim P = NewPartner("Test 046 Synchronizace")
+        Dim D = NewPartner("Test 046 Dodavatel S", 1)
+        Using F As New frmSyncConfig(P)
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(F, "lstDodavatelePovoleni")
+            Seznam.SelectedItems.Add(Seznam.Items(CStr(D)))
+            Application.DoEvents()
+            Assert.True(Toolbar(F, "tbSuppliersAllow").Tools("ManageSupplier").SharedProps.Enabled)
+        End Using
+    End Sub
 End Class
