@@ -468,59 +468,62 @@ Partial Public Class AddSmlouvaPolozka
         ' their ValueChanged handlers, and several of those call Prepocet again. Without this flag
         ' the calls would nest.
         IsInPrepocet = True
-        Dim vystup As Core.CoreOld.structure_DPH
+        Try
+            Dim vystup As Core.CoreOld.structure_DPH
 
-        ' The reduced and standard rates each get their VAT amount and total from their own base.
-        ' The total is the returned base plus the returned VAT, not the field value.
-        vystup = Core.CoreOld.NUMERIC_DPH_Vypocet(nmZaklad_Snizena_Cizi.Value, Accounting.VAT.UI.DPHSazbaSnizena)  'structure_dph
-        nmDPH_Snizena_Cizi.Value = vystup.DPHCastka
-        nmCelkem_Snizena_Cizi.Value = CDbl(vystup.DPHCastka + vystup.DPHZaklad)
+            ' The reduced and standard rates each get their VAT amount and total from their own base.
+            ' The total is the returned base plus the returned VAT, not the field value.
+            vystup = Core.CoreOld.NUMERIC_DPH_Vypocet(nmZaklad_Snizena_Cizi.Value, Accounting.VAT.UI.DPHSazbaSnizena)  'structure_dph
+            nmDPH_Snizena_Cizi.Value = vystup.DPHCastka
+            nmCelkem_Snizena_Cizi.Value = CDbl(vystup.DPHCastka + vystup.DPHZaklad)
 
-        vystup = Core.CoreOld.NUMERIC_DPH_Vypocet(nmZaklad_Zakladni_Cizi.Value, Accounting.VAT.UI.DPHSazbaZakladni)  'structure_dph
-        nmDPH_Zakladni_Cizi.Value = vystup.DPHCastka
-        nmCelkem_Zakladni_Cizi.Value = CDbl(vystup.DPHCastka + vystup.DPHZaklad)
+            vystup = Core.CoreOld.NUMERIC_DPH_Vypocet(nmZaklad_Zakladni_Cizi.Value, Accounting.VAT.UI.DPHSazbaZakladni)  'structure_dph
+            nmDPH_Zakladni_Cizi.Value = vystup.DPHCastka
+            nmCelkem_Zakladni_Cizi.Value = CDbl(vystup.DPHCastka + vystup.DPHZaklad)
 
 
-        ' When Divide is False, local = foreign × nmKurz, so 100 at a rate of 25 gives 2500. When
-        ' Divide is True, local = foreign / nmKurz, so 100 at 25 gives 4. All seven fields must
-        ' use the same direction, or the totals below mix the two.
-        If Not Divide Then
-            'VERZE * KURZ
-            nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value * nmKurz.Value
+            ' When Divide is False, local = foreign × nmKurz, so 100 at a rate of 25 gives 2500. When
+            ' Divide is True, local = foreign / nmKurz, so 100 at 25 gives 4. All seven fields must
+            ' use the same direction, or the totals below mix the two.
+            If Not Divide Then
+                'VERZE * KURZ
+                nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value * nmKurz.Value
 
-            nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value * nmKurz.Value
-            nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value * nmKurz.Value
-            nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value * nmKurz.Value
+                nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value * nmKurz.Value
+                nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value * nmKurz.Value
+                nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value * nmKurz.Value
 
-            nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value * nmKurz.Value
-            nmDPH_Zakladni.Value = nmDPH_Zakladni_Cizi.Value * nmKurz.Value
-            nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value * nmKurz.Value
-        Else
-            'VERZE / KURZ
-            nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value / nmKurz.Value
+                nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value * nmKurz.Value
+                nmDPH_Zakladni.Value = nmDPH_Zakladni_Cizi.Value * nmKurz.Value
+                nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value * nmKurz.Value
+            Else
+                'VERZE / KURZ
+                nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value / nmKurz.Value
 
-            nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value / nmKurz.Value
-            nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value / nmKurz.Value
-            nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value / nmKurz.Value
+                nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value / nmKurz.Value
+                nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value / nmKurz.Value
+                nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value / nmKurz.Value
 
-            nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value / nmKurz.Value
-            nmDPH_Zakladni.Value = nmDPH_Zakladni_Cizi.Value / nmKurz.Value
-            nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value / nmKurz.Value
-        End If
+                nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value / nmKurz.Value
+                nmDPH_Zakladni.Value = nmDPH_Zakladni_Cizi.Value / nmKurz.Value
+                nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value / nmKurz.Value
+            End If
 
-        ' Price type 0 adds the exempt base to the reduced and standard totals that include VAT.
-        ' Type 1 adds the three bases only, without VAT. Any other value leaves both totals as
-        ' they were.
-        Select Case CInt(cboTypCeny.SelectedItem.DataValue)
-            Case 0
-                nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmCelkem_Snizena_Cizi.Value + nmCelkem_Zakladni_Cizi.Value
-                nmCelkem.Value = nmZaklad_Osvobozena.Value + nmCelkem_Snizena.Value + nmCelkem_Zakladni.Value
-            Case 1
-                nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmZaklad_Snizena_Cizi.Value + nmZaklad_Zakladni_Cizi.Value
-                nmCelkem.Value = nmZaklad_Osvobozena.Value + nmZaklad_Snizena.Value + nmZaklad_Zakladni.Value
-        End Select
+            ' Price type 0 adds the exempt base to the reduced and standard totals that include VAT.
+            ' Type 1 adds the three bases only, without VAT. Any other value leaves both totals as
+            ' they were.
+            Select Case CInt(cboTypCeny.SelectedItem.DataValue)
+                Case 0
+                    nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmCelkem_Snizena_Cizi.Value + nmCelkem_Zakladni_Cizi.Value
+                    nmCelkem.Value = nmZaklad_Osvobozena.Value + nmCelkem_Snizena.Value + nmCelkem_Zakladni.Value
+                Case 1
+                    nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmZaklad_Snizena_Cizi.Value + nmZaklad_Zakladni_Cizi.Value
+                    nmCelkem.Value = nmZaklad_Osvobozena.Value + nmZaklad_Snizena.Value + nmZaklad_Zakladni.Value
+            End Select
 
-        IsInPrepocet = False
+        Finally
+            IsInPrepocet = False
+        End Try
     End Sub
 #End Region
 #End Region
