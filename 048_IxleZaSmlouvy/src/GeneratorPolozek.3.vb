@@ -245,42 +245,45 @@ Partial Public Class GeneratorPolozek
         ' effect.
         If Loaded = False Or IsInPrepocet Then Exit Sub
         IsInPrepocet = True
+        Try
 
-        ' The exempt base has no VAT step. It is only converted and added to the sums.
-        Dim DPH As Core.CoreOld.structure_DPH = Core.CoreOld.NUMERIC_DPH_Vypocet(CDbl(nmZaklad_Snizena_Cizi.Value), CInt(Core.NETCore.Accounting.VAT.UI.DPHSazbaSnizena))
-        nmDPH_Snizena_Cizi.Value = DPH.DPHCastka
-        ' Writing this total raises nmCelkem_Snizena_Cizi.ValueChanged. IsInPrepocet makes that
-        ' Prepocet2 call return at once, so the base just entered is not recalculated back from
-        ' the total.
-        nmCelkem_Snizena_Cizi.Value = DPH.DPHCastka + DPH.DPHZaklad
+            ' The exempt base has no VAT step. It is only converted and added to the sums.
+            Dim DPH As Core.CoreOld.structure_DPH = Core.CoreOld.NUMERIC_DPH_Vypocet(CDbl(nmZaklad_Snizena_Cizi.Value), CInt(Core.NETCore.Accounting.VAT.UI.DPHSazbaSnizena))
+            nmDPH_Snizena_Cizi.Value = DPH.DPHCastka
+            ' Writing this total raises nmCelkem_Snizena_Cizi.ValueChanged. IsInPrepocet makes that
+            ' Prepocet2 call return at once, so the base just entered is not recalculated back from
+            ' the total.
+            nmCelkem_Snizena_Cizi.Value = DPH.DPHCastka + DPH.DPHZaklad
 
-        DPH = Core.CoreOld.NUMERIC_DPH_Vypocet(CDbl(nmZaklad_Zakladni_Cizi.Value), CInt(Core.NETCore.Accounting.VAT.UI.DPHSazbaZakladni))
-        nmDPH_Zakladni_Cizi.Value = DPH.DPHCastka
-        nmCelkem_Zakladni_Cizi.Value = DPH.DPHCastka + DPH.DPHZaklad
+            DPH = Core.CoreOld.NUMERIC_DPH_Vypocet(CDbl(nmZaklad_Zakladni_Cizi.Value), CInt(Core.NETCore.Accounting.VAT.UI.DPHSazbaZakladni))
+            nmDPH_Zakladni_Cizi.Value = DPH.DPHCastka
+            nmCelkem_Zakladni_Cizi.Value = DPH.DPHCastka + DPH.DPHZaklad
 
-        ' Each home value is the foreign value times ExchangeRate. For example, 100 at a rate of
-        ' 25 gives 2500.
-        nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value * ExchangeRate.Value
-        nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value * ExchangeRate.Value
-        nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value * ExchangeRate.Value
-        nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value * ExchangeRate.Value
-        nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value * ExchangeRate.Value
-        StandardVat.Value = nmDPH_Zakladni_Cizi.Value * ExchangeRate.Value
-        nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value * ExchangeRate.Value
+            ' Each home value is the foreign value times ExchangeRate. For example, 100 at a rate of
+            ' 25 gives 2500.
+            nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value * ExchangeRate.Value
+            nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value * ExchangeRate.Value
+            nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value * ExchangeRate.Value
+            nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value * ExchangeRate.Value
+            nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value * ExchangeRate.Value
+            StandardVat.Value = nmDPH_Zakladni_Cizi.Value * ExchangeRate.Value
+            nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value * ExchangeRate.Value
 
-        ' Price type 0 sums totals including VAT. Price type 1 sums bases only. The exempt base
-        ' appears in both because it carries no VAT. Any other value leaves both grand totals
-        ' unchanged.
-        Select Case CInt(cboTypCeny.SelectedItem.DataValue)
-            Case 0
-                nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmCelkem_Snizena_Cizi.Value + nmCelkem_Zakladni_Cizi.Value
-                nmCelkem.Value = nmZaklad_Osvobozena.Value + nmCelkem_Snizena.Value + nmCelkem_Zakladni.Value
-            Case 1
-                nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmZaklad_Snizena_Cizi.Value + nmZaklad_Zakladni_Cizi.Value
-                nmCelkem.Value = nmZaklad_Osvobozena.Value + nmZaklad_Snizena.Value + nmZaklad_Zakladni.Value
-        End Select
+            ' Price type 0 sums totals including VAT. Price type 1 sums bases only. The exempt base
+            ' appears in both because it carries no VAT. Any other value leaves both grand totals
+            ' unchanged.
+            Select Case CInt(cboTypCeny.SelectedItem.DataValue)
+                Case 0
+                    nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmCelkem_Snizena_Cizi.Value + nmCelkem_Zakladni_Cizi.Value
+                    nmCelkem.Value = nmZaklad_Osvobozena.Value + nmCelkem_Snizena.Value + nmCelkem_Zakladni.Value
+                Case 1
+                    nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmZaklad_Snizena_Cizi.Value + nmZaklad_Zakladni_Cizi.Value
+                    nmCelkem.Value = nmZaklad_Osvobozena.Value + nmZaklad_Snizena.Value + nmZaklad_Zakladni.Value
+            End Select
 
-        IsInPrepocet = False
+        Finally
+            IsInPrepocet = False
+        End Try
     End Sub
 
     ''' <summary>
@@ -290,37 +293,40 @@ Partial Public Class GeneratorPolozek
     Private Sub Prepocet2()
         If Loaded = False Or IsInPrepocet Then Exit Sub
         IsInPrepocet = True
+        Try
 
-        ' The base is the total divided by (1 + rate/100). VB's / is floating-point division, so
-        ' an integer rate still gives a fraction. For example, at a rate of 10 a total of 110
-        ' gives a base of 100 and VAT of 10.
-        nmZaklad_Snizena_Cizi.Value = nmCelkem_Snizena_Cizi.Value / (1 + Core.NETCore.Accounting.VAT.UI.DPHSazbaSnizena / 100)
-        ' VAT is taken as total minus base, so base plus VAT always equals the total entered,
-        ' whatever rounding the editors apply to the base.
-        nmDPH_Snizena_Cizi.Value = nmCelkem_Snizena_Cizi.Value - nmZaklad_Snizena_Cizi.Value
-        nmZaklad_Zakladni_Cizi.Value = nmCelkem_Zakladni_Cizi.Value / (1 + Core.NETCore.Accounting.VAT.UI.DPHSazbaZakladni / 100)
-        nmDPH_Zakladni_Cizi.Value = nmCelkem_Zakladni_Cizi.Value - nmZaklad_Zakladni_Cizi.Value
+            ' The base is the total divided by (1 + rate/100). VB's / is floating-point division, so
+            ' an integer rate still gives a fraction. For example, at a rate of 10 a total of 110
+            ' gives a base of 100 and VAT of 10.
+            nmZaklad_Snizena_Cizi.Value = nmCelkem_Snizena_Cizi.Value / (1 + Core.NETCore.Accounting.VAT.UI.DPHSazbaSnizena / 100)
+            ' VAT is taken as total minus base, so base plus VAT always equals the total entered,
+            ' whatever rounding the editors apply to the base.
+            nmDPH_Snizena_Cizi.Value = nmCelkem_Snizena_Cizi.Value - nmZaklad_Snizena_Cizi.Value
+            nmZaklad_Zakladni_Cizi.Value = nmCelkem_Zakladni_Cizi.Value / (1 + Core.NETCore.Accounting.VAT.UI.DPHSazbaZakladni / 100)
+            nmDPH_Zakladni_Cizi.Value = nmCelkem_Zakladni_Cizi.Value - nmZaklad_Zakladni_Cizi.Value
 
-        ' This conversion and summing block must stay in step with the one in Prepocet. Otherwise
-        ' the home column would depend on which field the user edited last.
-        nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value * ExchangeRate.Value
-        nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value * ExchangeRate.Value
-        nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value * ExchangeRate.Value
-        nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value * ExchangeRate.Value
-        nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value * ExchangeRate.Value
-        StandardVat.Value = nmDPH_Zakladni_Cizi.Value * ExchangeRate.Value
-        nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value * ExchangeRate.Value
+            ' This conversion and summing block must stay in step with the one in Prepocet. Otherwise
+            ' the home column would depend on which field the user edited last.
+            nmZaklad_Osvobozena.Value = nmZaklad_Osvobozena_Cizi.Value * ExchangeRate.Value
+            nmZaklad_Snizena.Value = nmZaklad_Snizena_Cizi.Value * ExchangeRate.Value
+            nmDPH_Snizena.Value = nmDPH_Snizena_Cizi.Value * ExchangeRate.Value
+            nmCelkem_Snizena.Value = nmCelkem_Snizena_Cizi.Value * ExchangeRate.Value
+            nmZaklad_Zakladni.Value = nmZaklad_Zakladni_Cizi.Value * ExchangeRate.Value
+            StandardVat.Value = nmDPH_Zakladni_Cizi.Value * ExchangeRate.Value
+            nmCelkem_Zakladni.Value = nmCelkem_Zakladni_Cizi.Value * ExchangeRate.Value
 
-        Select Case CInt(cboTypCeny.SelectedItem.DataValue)
-            Case 0
-                nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmCelkem_Snizena_Cizi.Value + nmCelkem_Zakladni_Cizi.Value
-                nmCelkem.Value = nmZaklad_Osvobozena.Value + nmCelkem_Snizena.Value + nmCelkem_Zakladni.Value
-            Case 1
-                nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmZaklad_Snizena_Cizi.Value + nmZaklad_Zakladni_Cizi.Value
-                nmCelkem.Value = nmZaklad_Osvobozena.Value + nmZaklad_Snizena.Value + nmZaklad_Zakladni.Value
-        End Select
+            Select Case CInt(cboTypCeny.SelectedItem.DataValue)
+                Case 0
+                    nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmCelkem_Snizena_Cizi.Value + nmCelkem_Zakladni_Cizi.Value
+                    nmCelkem.Value = nmZaklad_Osvobozena.Value + nmCelkem_Snizena.Value + nmCelkem_Zakladni.Value
+                Case 1
+                    nmCelkem_Cizi.Value = nmZaklad_Osvobozena_Cizi.Value + nmZaklad_Snizena_Cizi.Value + nmZaklad_Zakladni_Cizi.Value
+                    nmCelkem.Value = nmZaklad_Osvobozena.Value + nmZaklad_Snizena.Value + nmZaklad_Zakladni.Value
+            End Select
 
-        IsInPrepocet = False
+        Finally
+            IsInPrepocet = False
+        End Try
     End Sub
 
     ''' <summary>
