@@ -260,6 +260,7 @@ Friend Class frmConnect
         If e.Button.Key = "Edit" Then
             Dim frm As New FrmConnectFiles
             frm.ShowDialog()
+            frm.Dispose()
             Nacist()
         End If
     End Sub
