@@ -209,6 +209,20 @@ Public Class SmlouvyTests
     End Sub
 
     <Fact>
+    Public Sub MonthlyItems_TheBaseDateOnceAndOneItemAMonthAfterIt()
+        ' The generator as the items' Navrhar tool opens it (monthly is its default period).
+        Using G As New GeneratorPolozek(Smlouva2)
+            G.Show()
+            Find(Of Control)(G, "TxtVarSymbol").Text = "480200"
+            Find(Of NumericUpDown)(G, "nmMesic").Value = 2
+            Find(Of Button)(G, "BtnOK").PerformClick()
+            Application.DoEvents()
+        End Using
+        Assert.Equal(3, CInt(Value("SELECT COUNT(*) FROM DOKLADY WHERE ID_Smlouva=@ID", Smlouva2)))
+        Assert.Equal(3, CInt(Value("SELECT COUNT(DISTINCT Datum_Splatnost) FROM DOKLADY WHERE ID_Smlouva=@ID", Smlouva2)))
+    End Sub
+
+    <Fact>
     Public Sub DeleteFromTheList_RemovesTheContractWithItsItems()
         Using F = Otevrit()
             Vybrat(F, Smlouva1)
