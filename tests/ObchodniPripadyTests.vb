@@ -80,6 +80,21 @@ Public Class ObchodniPripadyTests
     End Sub
 
     <Fact>
+    Public Sub PRIJATE_OBCHPRIPADY_UpravenyPripadSiNechaCislo()
+        Using F = Seznam()
+            Dim Grid = Find(Of UltraGrid)(F, "Grd")
+            Grid.Selected.Rows.Clear()
+            Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CStr(r.Cells("Cislo").Value) = "OP051-1").Selected = True
+            Dialogy(Sub() Nastroj(Find(Of Pripady)(F, "Pripady1"), "Edit"),
+                    Sub(Karta)
+                        Find(Of Control)(Karta, "TxtPoznamka").Text = "Test 051 upravený"
+                        Karta.DialogResult = DialogResult.OK
+                    End Sub)
+            Assert.Equal("OP051-1", CStr(Value("SELECT Cislo FROM PRIPADY WHERE ID_Kontakt=@ID AND Poznamka=N'Test 051 upravený'", Zakaznik)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PRIJATE_OBCHPRIPADY_BezZakaznikaPripadNevznikne()
         Using F = Seznam()
             Dim Pred = CInt(Value("SELECT count(*) FROM PRIPADY"))
