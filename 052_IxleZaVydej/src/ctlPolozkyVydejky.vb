@@ -989,6 +989,7 @@ Public Class ctlPolozkyVydejky
                 Core.NETCore.Warehouse.Polozka.IDSkladKarta(CInt(Grd.Selected.Rows(0).Cells("ID").Value)) = IDSK
 
             Case "ItemHistory"
+                If Grd.Selected.Rows.Count < 1 Then Exit Sub
                 Core.NETCore.Doklady.UniversalController.ShowItemHistoryInfo(CInt(Grd.Selected.Rows(0).Cells("ID").Value))
                 Exit Sub
 
