@@ -16,6 +16,7 @@ Public Class Add_Polozka_Zbozi
     Private iIDMena As Integer = -1
     Private iIDKontakt As Integer = -1
     Private iIDPrijemce As Integer = -1
+    Private iUlozitChyba As Boolean = False
     'Update 14/04/2010 - Pridani: Pri editaci dokladu
     Dim iReadOnly As Boolean = False
     Private iReadOnlyMsg As String = ""
@@ -70,9 +71,9 @@ Public Class Add_Polozka_Zbozi
             Me.cboRefCena.Enabled = False
             Me.chkVzdyPravidlem.Enabled = False
         Else
-            Me.chkMinusem.Enabled = True
+            If Not Me.CtlProductGroup1.isReadOnly Then Me.chkMinusem.Enabled = True
             Me.pnContent.Enabled = True
-            Me.InfoLabel1.ResetInfoText()
+            If Not Me.CtlProductGroup1.isReadOnly Then Me.InfoLabel1.ResetInfoText()
             Me.BtnOK.Enabled = True
             Me.BtnRetry.Enabled = True
             Me.BtnPredkontace.Enabled = True
@@ -186,6 +187,7 @@ Public Class Add_Polozka_Zbozi
 
     Private Sub Ulozit()
         Dim Cmd As New Core.IxlezaSQLCommand
+        iUlozitChyba = False
 
         Try
 
@@ -219,6 +221,7 @@ Public Class Add_Polozka_Zbozi
             End If
 
         Catch ex As Exception
+            iUlozitChyba = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
             Call Core.NETCore.Database.Close(Cmd)
@@ -288,6 +291,7 @@ Public Class Add_Polozka_Zbozi
         If Me.DialogResult = DialogResult.OK Or Me.DialogResult = DialogResult.Retry Then
             If ValidateForm() = True Then
                 Call Ulozit()
+                If iUlozitChyba Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -383,7 +387,9 @@ Public Class Add_Polozka_Zbozi
         ' dialog untouched.
         If AddNewMode Then
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(848), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
+                If Not ValidateForm() Then Exit Sub
                 Call Ulozit()
+                If iUlozitChyba Then Exit Sub
                 AddNewMode = False
             Else
                 Exit Sub
@@ -399,7 +405,9 @@ Public Class Add_Polozka_Zbozi
         ' split, and is no longer deleted on cancel.
         If AddNewMode Then
             If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(849), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
+                If Not ValidateForm() Then Exit Sub
                 Call Ulozit()
+                If iUlozitChyba Then Exit Sub
                 AddNewMode = False
             Else
                 Exit Sub
@@ -411,10 +419,11 @@ Public Class Add_Polozka_Zbozi
 
     Private Sub txeZakukaDo_EditorButtonClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles txeZakukaDo.EditorButtonClick
         If CStr(e.Button.Key) = "Set" Then
-            Dim frmDIs As New Zaruka(iID)
-            If frmDIs.ShowDialog() = DialogResult.OK Then
-                Call Set_Zaruka()
-            End If
+            Using frmDIs As New Zaruka(iID)
+                If frmDIs.ShowDialog() = DialogResult.OK Then
+                    Call Set_Zaruka()
+                End If
+            End Using
         End If
     End Sub
 
