@@ -75,7 +75,7 @@ Public Class Add_Polozka_Bonus
 
         Else
             Me.pnContent.Enabled = True
-            Me.InfoLabel1.ResetInfoText()
+            If Not Me.CtlProductGroup1.isReadOnly Then Me.InfoLabel1.ResetInfoText()
             Me.BtnOK.Enabled = True
             Me.BtnRetry.Enabled = True
             Me.BtnPredkontace.Enabled = True
@@ -411,7 +411,9 @@ Public Class Add_Polozka_Bonus
             End If
             ' Opening the editor first saves the new line. It then clears AddNewMode, so a later
             ' cancel no longer deletes the line and a later save takes the edit path.
+            If Not ValidateForm() Then Exit Sub
             Call Ulozit()
+            If SaveFailed Then Exit Sub
             AddNewMode = False
         End If
 
@@ -426,7 +428,9 @@ Public Class Add_Polozka_Bonus
                 Exit Sub
             End If
             ' The same save-first rule applies as for the posting template button.
+            If Not ValidateForm() Then Exit Sub
             Call Ulozit()
+            If SaveFailed Then Exit Sub
             AddNewMode = False
         End If
 
