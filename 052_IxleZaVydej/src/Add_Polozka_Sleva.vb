@@ -431,6 +431,7 @@ Public Class Add_Polozka_Sleva
 
             'JE TO NOVA POLOZKA A MAJI SE VYPLNIT PREDKONTACE
             Ulozit() 'ULOZI DOKLAD
+            If Not iSaveOK Then Exit Sub
             ' Clearing add mode here means a later Cancel no longer deletes the line that the
             ' posting template was just attached to.
             AddNewMode = False
@@ -451,6 +452,7 @@ Public Class Add_Polozka_Sleva
 
             'JE TO NOVA POLOZKA A MAJI SE VYPLNIT PREDKONTACE
             Ulozit() 'ULOZI DOKLAD
+            If Not iSaveOK Then Exit Sub
             ' Clearing add mode here means a later Cancel no longer deletes the line that the VAT
             ' breakdown was just attached to.
             AddNewMode = False

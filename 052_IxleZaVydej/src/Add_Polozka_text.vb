@@ -244,6 +244,7 @@ Public Class Add_Polozka_text
             If Ixleza.Controls.UI.MsgboxTranslated(846, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 If Not ValidateForm() Then Exit Sub
                 Ulozit()
+                If Not SaveOK Then Exit Sub
 
                 ' The line is saved now, so a later cancel must not delete it.
                 AddNewMode = False
@@ -262,6 +263,7 @@ Public Class Add_Polozka_text
             If Ixleza.Controls.UI.MsgboxTranslated(847, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 If Not ValidateForm() Then Exit Sub
                 Ulozit()
+                If Not SaveOK Then Exit Sub
 
                 AddNewMode = False
             Else

@@ -303,7 +303,9 @@ Public Class Add_Polozka_Zbozi
         ' AddNewMode stops a later Cancel from deleting the row.
         If AddNewMode Then
             If MsgboxTranslated(Translator.LocalizedString(883), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
+                If Not ValidateForm() Then Exit Sub
                 Ulozit()
+                If iUlozitChyba Then Exit Sub
                 AddNewMode = False
             Else
                 Exit Sub
@@ -318,7 +320,9 @@ Public Class Add_Polozka_Zbozi
         ' row.
         If AddNewMode Then
             If MsgboxTranslated(Translator.LocalizedString(884), MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
+                If Not ValidateForm() Then Exit Sub
                 Ulozit()
+                If iUlozitChyba Then Exit Sub
                 AddNewMode = False
             Else
                 Exit Sub

@@ -237,6 +237,7 @@ Public Class Add_Polozka_text
   Private Sub BtnPredkontace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPredkontace.Click
     If AddNewMode Then
       If UI.MsgboxTranslated(846, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+        If Not ValidateForm() Then Exit Sub
         Ulozit()
         If iUlozitChyba Then Exit Sub
         ' The line is now stored, so clearing the flag stops a later cancel from deleting it.
@@ -255,6 +256,7 @@ Public Class Add_Polozka_text
   Private Sub BtnCleneniDPH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCleneniDPH.Click
     If AddNewMode Then
       If UI.MsgboxTranslated(847, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+        If Not ValidateForm() Then Exit Sub
         Ulozit()
         If iUlozitChyba Then Exit Sub
         AddNewMode = False
