@@ -17,6 +17,7 @@ Public Class Add_Polozka_Sluzba
     Private iIDMena As Integer = -1
     Private iIDKontakt As Integer = -1
   Private iJeDobropis As Boolean = False
+  Private iUlozeno As Boolean = False
 
 #End Region
 
@@ -154,6 +155,7 @@ Public Class Add_Polozka_Sluzba
   Private Sub Ulozit()
     Dim ocmdSQLCommand As New SqlClient.SqlCommand
     ocmdSQLCommand.Connection = Database.Connection
+    iUlozeno = False
     '********************************************************************************************
     Try
       ' The row exists even for a new line, so saving is always an UPDATE by iID.
@@ -166,15 +168,15 @@ Public Class Add_Polozka_Sluzba
                                       "Poznamka= '" & Core.NETCore.Database.CorrectSQLString(Me.TxtPoznamka.Text, 80) & "', 					" & _
                                       "Je_Zaokrouhleni=" & Core.NETCore.Enums.Doklady.Je_Zaokrouhleni.Ne & " WHERE		ID=" & iID
       ocmdSQLCommand.ExecuteNonQuery()
+      ' Price, quantity and sign are written by CtlCeny1 only after the UPDATE above succeeded.
+      ' The minus flag is passed here.
+      CtlCeny1.Ulozit(iID, chkMinusem.Checked, 0)
+      iUlozeno = True
       '********************************************************************************************
     Catch ex As Exception
       Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
     Finally
       Core.NETCore.Database.Close(ocmdSQLCommand)
-
-      ' Runs in Finally, so price, quantity and sign are written by CtlCeny1 whether or not the
-      ' UPDATE above succeeded. The minus flag is passed here.
-      CtlCeny1.Ulozit(iID, chkMinusem.Checked, 0)
     End Try
   End Sub
 
@@ -227,6 +229,7 @@ Public Class Add_Polozka_Sluzba
     If Me.DialogResult = System.Windows.Forms.DialogResult.OK Then
       If ValidateForm() Then
         Ulozit()
+        If Not iUlozeno Then e.Cancel = True
       Else
         ' Failed validation keeps the dialog open, and nothing is saved.
         e.Cancel = True

@@ -25,6 +25,8 @@ Public Class Add_Polozka_Zaloha
 
     Dim iReadOnlyMsg As String = ""
 
+    Dim SaveOK As Boolean = False
+
 
 #End Region
 
@@ -129,19 +131,21 @@ Public Class Add_Polozka_Zaloha
 
         cm.Connection = NETCore.Database.Connection
 
+        SaveOK = False
         Try
             ' The line is updated, not inserted, so a row with iID must already exist. It is
             ' always stored as an advance payment: an income movement, no product, no stock
             ' receipt and no rounding. Both text fields are passed with a length of 80.
             cm.CommandText = "UPDATE		DOKLADY_Polozky SET			ID_Doklad=" & iIDDoklad & ", 					ID_Typ=" & Enums.TypPolozky.Zaloha & ", 					ID_DruhPohybu=" & Enums.TypPohybu.Prijem & ", 					ID_Produkt=-1 ,					PrijmoutNaSklad=" & 0 & ", 					PrijmutoNaSklad=" & 0 & ", 					Poznamka= '" & NETCore.Database.CorrectSQLString(Me.TxtPoznamka.Text, 80) & "', 					Nazev_2= '" & NETCore.Database.CorrectSQLString(Me.TxtPolozka.Text, 80) & "', 					Je_Zaokrouhleni=" & 0 & " WHERE		ID=" & iID
             cm.ExecuteNonQuery()
+            ' Prices are saved by the price control under the same line ID after the line's own
+            ' fields, only when their UPDATE succeeded.
+            Me.CtlCeny1.Ulozit(iID, False, 0)
+            SaveOK = True
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
         Finally
             NETCore.Database.Close(cm)
-            ' Prices are saved by the price control under the same line ID after the line's own
-            ' fields.
-            Me.CtlCeny1.Ulozit(iID, False, 0)
         End Try
 
     End Sub
@@ -210,6 +214,7 @@ Public Class Add_Polozka_Zaloha
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If Me.ValidateForm Then
                 Ulozit()
+                If Not SaveOK Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
