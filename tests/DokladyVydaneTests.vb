@@ -273,6 +273,17 @@ Public Class DokladyVydaneTests
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID_OriginDocument=@ID", Pred)))
     End Sub
 
+    ''' <summary>The list's full edit (EditFull, AdminEdit) confirmed with OK keeps the invoice's recipient.</summary>
+    <Fact>
+    Public Sub EditFull_OKKeepsTheRecipient()
+        Dim ID = Faktura("T052E-A")
+        Using F = Seznam()
+            Najit(F, "T052E-A")
+            Dialogy(Sub() Nastroj(F, "EditFull"), Sub(Dlg) Find(Of Button)(Dlg, "BtnOK").PerformClick())
+        End Using
+        Assert.Equal(Partner, CInt(Value("SELECT ID_Prijemce FROM DOKLADY WHERE ID=@ID", ID)))
+    End Sub
+
     ''' <summary>The number that the series of kind Druh (db/85_vydej.sql) gives after its last one and Dalsich more.</summary>
     Private Shared Function Dalsi(Druh As Integer, Predpona As String, Dalsich As Integer) As String
         Return Predpona & (CInt(Value("SELECT Posledni FROM DOKLADY_CiselneRady WHERE DruhDokladu=@ID", Druh)) + Dalsich).ToString.PadLeft(6, "0"c)
