@@ -380,7 +380,7 @@ Partial Public Class Doklad_Paragon
     Private Sub CboDoprava_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboDoprava.ValueChanged
         ' Only the Zasilkovna service has branches. For it, the branch list is filled and the
         ' stored branch is preselected.
-        If Core.NETCore.Dopravy.Doprava.IsZasilkovna(Core.NETCore.Dopravy.Doprava.DopravniSluzbakDoprave(CboDoprava.SelectedItem.DataValue)) Then
+        If CboDoprava.SelectedItem IsNot Nothing AndAlso Core.NETCore.Dopravy.Doprava.IsZasilkovna(Core.NETCore.Dopravy.Doprava.DopravniSluzbakDoprave(CboDoprava.SelectedItem.DataValue)) Then
             Core.NETCore.Dopravy.Doprava.ListOfZasilkovnaBranches(cboDopravaPoddoprava, iIDDopravaPoddoprava)
             cboDopravaPoddoprava.Enabled = True
 
