@@ -74,7 +74,7 @@ Partial Public Class Doklad_FakturaZalohova
                 If Core.CurrentConnection.mdCurrent.User.IsSupervisor Or Core.NETCore.Users.AccessRightManager.OveritOpravneni(373, False) Then
                     Me.InfoLabel1.UnlockButton = True
                 End If
-            ElseIf Core.NETCore.Doklady.Vydane.Doklad.SentByEmail(iID) Then
+            ElseIf Core.NETCore.Doklady.Vydane.Doklad.SentByEmail(iID) AndAlso Not Core.Periody.Overovani.Uzamceno(iID) Then
                 Me.InfoLabel1.InfoType = Core.InfoLabel.InfoLabelType.Information
                 Me.InfoLabel1.SetInfoText("Doklad byl odeslán e-mailem.", Me.Height)
 
