@@ -73,7 +73,7 @@ Partial Public Class Doklad_Paragon
             If Core.CurrentConnection.mdCurrent.User.IsSupervisor = True Then
                 InfoLabel1.UnlockButton = True
             End If
-        ElseIf Core.NETCore.Doklady.Vydane.Doklad.SentByEmail(iID) = True Then
+        ElseIf Core.NETCore.Doklady.Vydane.Doklad.SentByEmail(iID) = True AndAlso Not Core.Periody.Overovani.Uzamceno(iID) Then
             'doklad odeslan emailem
             InfoLabel1.InfoType = Core.InfoLabel.InfoLabelType.GREENMESSAGE
             InfoLabel1.SetInfoText("Doklad byl odeslán e-mailem.", Me.Height)
