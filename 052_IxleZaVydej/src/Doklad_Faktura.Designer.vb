@@ -56,7 +56,7 @@ Partial Public Class Doklad_Faktura
 
             IsReadOnly = True
         Else
-            If Core.NETCore.Doklady.Vydane.Doklad.SentByEmail(ID) Then
+            If Core.NETCore.Doklady.Vydane.Doklad.SentByEmail(ID) AndAlso Not Core.Periody.Overovani.Uzamceno(ID) Then
                 IxlezaInfoPanel1.InitInfoPanel("INFO", "Doklad byl odeslán e-mailem.", Core.IxlezaInfoPanel.LabelTypes.Information, False)
                 IsReadOnly = False
             Else
