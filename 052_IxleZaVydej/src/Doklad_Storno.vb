@@ -138,14 +138,14 @@ Public Class Doklad_Storno
         If AddNewMode = True Then
 
 
-            ' Runs before Stornovat. An error here is reported, but the cancellation still
-            ' continues.
-            DeleteNakListy()
-
             If Stornovat(iID, cb_duvodstorna.Text) <> True Then
                 Me.DialogResult = Windows.Forms.DialogResult.Cancel
                 Exit Sub
             End If
+
+            ' Runs only after a successful Stornovat. An error here is reported, but the rest
+            ' still continues.
+            DeleteNakListy()
 
             ' Kind and type are read again after cancelling. Only a retail-sale cash document gets
             ' a further cash document created from it.
