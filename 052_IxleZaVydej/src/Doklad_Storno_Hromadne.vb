@@ -100,6 +100,7 @@ Partial Public Class Doklad_Storno_Hromadne
     ''' <remarks></remarks>
     Public Function Stornovat(ByVal ID As Integer, ByVal Duvod As String) As Boolean
         Dim sqlComd As New SqlClient.SqlCommand
+        Dim tr As SqlClient.SqlTransaction = Nothing
         Try
             sqlComd.Connection = Core.NETCore.Database.Connection
             ' The parameter is added once and reused by every command text set below.
@@ -109,6 +110,8 @@ Partial Public Class Doklad_Storno_Hromadne
             ' is not, nothing is cancelled here, but the recalculation below still runs.
             If OptStornovatVydejky.Checked Then
                 If Core.NETCore.Warehouse.Vydejka.CreateItem_DeletetedList_ByDocument(ID) Then
+                    tr = sqlComd.Connection.BeginTransaction()
+                    sqlComd.Transaction = tr
                     sqlComd.CommandText = "EXEC sp_DOKLADY_Storno " & ID & "," & Core.CurrentConnection.mdCurrent.User.ID & ",@Duvod,1 "
                     sqlComd.ExecuteNonQuery()
                     sqlComd.CommandText = "EXEC sp_DOKLADY_Storno " & ID & "," & Core.CurrentConnection.mdCurrent.User.ID & ",@Duvod,2 "
@@ -124,6 +127,8 @@ Partial Public Class Doklad_Storno_Hromadne
                 ' Detaching runs steps 2, 4 and 5 only. Receipts and linked items are first moved
                 ' to ID_Doklad -1, so the later steps no longer see them.
                 Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress(5, 1, Translator.LocalizedString(1073))
+                tr = sqlComd.Connection.BeginTransaction()
+                sqlComd.Transaction = tr
                 sqlComd.CommandText = "UPDATE DOKLADY_Prijemky SET ID_Doklad=-1 WHERE ID_Doklad=" & ID
                 sqlComd.ExecuteNonQuery()
 
@@ -145,6 +150,10 @@ Partial Public Class Doklad_Storno_Hromadne
             End If
 
 
+            If tr IsNot Nothing Then
+                tr.Commit()
+                tr = Nothing
+            End If
             Stornovat = True
 
             ' This shares the Try with the steps above, so an exception in any of them skips the
@@ -152,6 +161,12 @@ Partial Public Class Doklad_Storno_Hromadne
             Core.NETCore.Doklady.Vydane.Doklad.PrepocetDokladu(ID)
 
         Catch ex As Exception
+            If tr IsNot Nothing Then
+                Try
+                    tr.Rollback()
+                Catch
+                End Try
+            End If
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             Core.NETCore.Database.Close(sqlComd)
