@@ -10,6 +10,7 @@ Partial Public Class Doklad_Faktura
     Inherits IForm
 
 #Region "Methods"
+    Private bUlozeno As Boolean
 
     Private Sub Nacist()
 
@@ -124,6 +125,7 @@ Partial Public Class Doklad_Faktura
 
         Dim cmd As New SqlCommand
         cmd.Connection = Database.Connection
+        bUlozeno = False
         Try
 
 
@@ -168,13 +170,13 @@ Partial Public Class Doklad_Faktura
 
             CtlPrijemce1.UlozitPrijemce()
             CtlOdberatel1.UlozitOdberatele()
+            bUlozeno = True
 
             Dim uzamceno As Boolean? = Core.Periody.Overovani.Uzamceno(ID)
 
 
         Catch ex As Exception
-            ' Errors are reported here and not rethrown, so callers that save and then close or
-            ' print carry on either way.
+            ' Errors are reported here and not rethrown; bUlozeno tells callers the save failed.
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod())
         Finally
             Database.Close(cmd)
@@ -267,6 +269,7 @@ Partial Public Class Doklad_Faktura
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If Me.ValidateForm Then
                 Ulozit()
+                If Not bUlozeno Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -349,6 +352,7 @@ Partial Public Class Doklad_Faktura
 
                     If Me.ValidateForm Then
                         Ulozit()
+                        If Not bUlozeno Then Exit Sub
                         Me.AddNewMode = False
                     Else
                         Exit Sub
@@ -361,6 +365,7 @@ Partial Public Class Doklad_Faktura
 
                 If Me.ValidateForm Then
                     Ulozit()
+                    If Not bUlozeno Then Exit Sub
                 Else
                     Exit Sub
                 End If
@@ -463,6 +468,10 @@ Partial Public Class Doklad_Faktura
 
             If MsgBox(Translator.LocalizedString(827), vbYesNo) = vbYes Then
                 Me.Ulozit()
+                If Not bUlozeno Then
+                    Cancel = True
+                    Exit Sub
+                End If
                 Me.AddNewMode = False
             Else
                 Cancel = True
