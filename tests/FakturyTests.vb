@@ -284,6 +284,22 @@ Public Class FakturyTests
     End Sub
 
     ''' <summary>
+    ''' Storno of a receipt printed on the fiscal register is refused with a message: the dialog ends
+    ''' as not cancelled and no reason is stored on the receipt.
+    ''' </summary>
+    <Fact>
+    Public Sub Storno_RefusesAReceiptPrintedOnTheFiscalRegister()
+        Dim ID = Core.NETCore.Doklady.Vydane.Doklad.Create(New Core.NETCore.Doklady.Vydane.Doklad.CreateOptions With {.DruhDokladu = Core.NETCore.Doklady.Vydane.Enums.Druhy.Paragon, .IDPartner = Partner, .IDPrijemce = Partner})
+        Value("UPDATE DOKLADY SET PrintedOnFiskal=1 WHERE ID=@ID", ID)
+        Using Frm = Stornovat(ID, "Chybně vystaveno")
+            Assert.Equal(DialogResult.Cancel, Frm.DialogResult)
+        End Using
+        Assert.Equal("", CStr(Value("SELECT isnull(Je_Storno_Duvod, '') FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Equal(0, CInt(Value("SELECT isnull(Je_Storno,0) FROM DOKLADY WHERE ID=@ID", ID)))
+        Assert.Single(Shown)
+    End Sub
+
+    ''' <summary>
     ''' A new invoice in its editor (Doklad_Faktura, as PCLDoklady opens a new invoice), two text
     ''' items added through the editor's item list (ctlPolozkyDokladu.Add and its item dialog), saved
     ''' with OK: the invoice holds both items and their total.
