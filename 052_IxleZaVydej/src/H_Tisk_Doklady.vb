@@ -179,6 +179,9 @@ Public Class H_Tisk_Doklady
                 BtnNahled.Enabled = False
                 BtnStorno.Enabled = False
                 BtnZrusitTisk.Enabled = True
+                CboDokument.Enabled = False
+                CboTiskarna.Enabled = False
+                nm_Kopie.Enabled = False
 
             Case StavTisku.PoNacteni
 
@@ -229,6 +232,7 @@ Public Class H_Tisk_Doklady
             Case StavTisku.OdesilaniEmailu
                 pbStavTisku.Visible = True
                 lbStav.Visible = True
+                BtnOdeslatEmail.Enabled = False
         End Select
 
         lstVydejky.Refresh()
