@@ -307,6 +307,9 @@ Public Class Tisk_Hromadny_Vydejky
 
     Private Sub bg_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bg.RunWorkerCompleted
         SetLayout(StavTisku.Dokonceno)
+        If e.Error IsNot Nothing Then
+            Call UI.MsgboxTranslated(e.Error.Message, MsgBoxStyle.Exclamation, Nothing, "")
+        End If
     End Sub
 
     ''' <summary>
