@@ -316,7 +316,7 @@ Partial Class Tisk_Hromadny_Vydejky
         Me.lstVydejky.Size = New System.Drawing.Size(531, 161)
         UltraListViewSubItemColumn2.Key = "Stav"
         UltraListViewSubItemColumn2.Text = "Stav"
-        UltraListViewSubItemColumn2.VisiblePositionInDetailsView = 2
+        UltraListViewSubItemColumn2.VisiblePositionInDetailsView = 3
         UltraListViewSubItemColumn3.Key = "Datum"
         UltraListViewSubItemColumn3.Text = "Dat. vystavení"
         UltraListViewSubItemColumn3.VisiblePositionInDetailsView = 1
