@@ -239,6 +239,9 @@ Public Class Tisk_Hromadny_Prijemka
     End Sub
     Private Sub bg_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bg.RunWorkerCompleted
         setTlacitka("", StavTisku.Dokonceno)
+        If e.Error IsNot Nothing Then
+            Ixleza.Controls.UI.MsgboxTranslated(e.Error.Message, MsgBoxStyle.Exclamation, Nothing, "")
+        End If
 
     End Sub
 
