@@ -286,7 +286,7 @@ Partial Class Tisk_Hromadny_Prijemka
         Me.lvFaktury.Size = New System.Drawing.Size(533, 250)
         UltraListViewSubItemColumn1.Key = "Stav"
         UltraListViewSubItemColumn1.Text = "Stav"
-        UltraListViewSubItemColumn1.VisiblePositionInDetailsView = 2
+        UltraListViewSubItemColumn1.VisiblePositionInDetailsView = 3
         UltraListViewSubItemColumn2.Key = "SubItemColumn 1"
         UltraListViewSubItemColumn2.Text = "Interni cislo"
         UltraListViewSubItemColumn2.VisiblePositionInDetailsView = 1
