@@ -297,12 +297,13 @@ Partial Public Class Tisk_Paragon
             Dim Odpoved As Boolean
             'Email doklady
             If (PrintEmailAttachment1.SendPDF = True Or PrintEmailAttachment1.SendEDI = True Or PrintEmailAttachment1.SendItems = True Or PrintEmailAttachment1.SendApsi = True) Then
-                Dim PdfName, EdiDocName, ItemsDoc As String
+                Dim PdfName, EdiDocName, ApsiDocName, ItemsDoc As String
                 ' Unused attachments stay empty strings. With only a PDF the list passed to
-                ' sendmail is "name.pdf;;", and File.Exists on an empty name is False, so the
+                ' sendmail is "name.pdf;;;", and File.Exists on an empty name is False, so the
                 ' deletes below skip it.
                 PdfName = ""
                 EdiDocName = ""
+                ApsiDocName = ""
                 ItemsDoc = ""
 
                 If PrintEmailAttachment1.SendPDF = True Then
@@ -314,13 +315,13 @@ Partial Public Class Tisk_Paragon
                     EdiDocName = IxleZa.EDI.Export.IxlezaNET.VydaneDoklady.ExportToIxlezaXML(iIDDoklad, True)
                 End If
                 If PrintEmailAttachment1.SendApsi Then
-                    EdiDocName = IxleZa.EDI.Export.IxlezaNET.VydaneDoklady.ExportToApsi(iIDDoklad)
+                    ApsiDocName = IxleZa.EDI.Export.IxlezaNET.VydaneDoklady.ExportToApsi(iIDDoklad)
                 End If
                 If PrintEmailAttachment1.SendItems = True Then
                     ItemsDoc = Core.Printing.Print.CreateExportItems(iIDDoklad, Printing.Print.ExportItemsType.vydane, PrintEmailAttachment1.SendItemsFormat, True, "")
                 End If
 
-                Odpoved = Core.NETCore.Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting, txtEmailAdress.Text, Core.Setting.SettingForPrint.Subject(PrintGroup), Core.Setting.SettingForPrint.EmailBody(PrintGroup), PdfName & ";" & EdiDocName & ";" & ItemsDoc)
+                Odpoved = Core.NETCore.Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting, txtEmailAdress.Text, Core.Setting.SettingForPrint.Subject(PrintGroup), Core.Setting.SettingForPrint.EmailBody(PrintGroup), PdfName & ";" & EdiDocName & ";" & ItemsDoc & ";" & ApsiDocName)
                 ' The send result is stored either way, so a failed send marks the document as not
                 ' sent.
                 NETCore.Doklady.Vydane.Doklad.SentByEmail(iIDDoklad) = Odpoved
@@ -337,6 +338,10 @@ Partial Public Class Tisk_Paragon
                 End Try
                 Try
                     If System.IO.File.Exists(ItemsDoc) Then System.IO.File.Delete(ItemsDoc)
+                Catch
+                End Try
+                Try
+                    If System.IO.File.Exists(ApsiDocName) Then System.IO.File.Delete(ApsiDocName)
                 Catch
                 End Try
 
