@@ -229,10 +229,11 @@ Partial Public Class Tisk_Faktura
             ' also be non-blank, as checked above.
             If PrintEmailAttachment1.SendPDF Or PrintEmailAttachment1.SendEDI Or PrintEmailAttachment1.SendItems Or PrintEmailAttachment1.SendApsi Then
 
-                ' Unselected kinds stay empty, so the joined list always has three ';'-separated
+                ' Unselected kinds stay empty, so the joined list always has four ';'-separated
                 ' slots.
                 Dim sPDF As String = ""
                 Dim sEdi As String = ""
+                Dim sApsi As String = ""
                 Dim sItems As String = ""
 
                 If PrintEmailAttachment1.SendPDF Then
@@ -242,14 +243,14 @@ Partial Public Class Tisk_Faktura
                     sEdi = EDI.Export.IxlezaNET.VydaneDoklady.ExportToIxlezaXML(iIDDoklad, True)
                 End If
                 If PrintEmailAttachment1.SendApsi Then
-                    sEdi = EDI.Export.IxlezaNET.VydaneDoklady.ExportToApsi(iIDDoklad)
+                    sApsi = EDI.Export.IxlezaNET.VydaneDoklady.ExportToApsi(iIDDoklad)
                 End If
                 If PrintEmailAttachment1.SendItems Then
                     sItems = Core.Printing.Print.CreateExportItems(iIDDoklad, Core.Printing.Print.ExportItemsType.qryItems, PrintEmailAttachment1.SendItemsFormat, True)
                 End If
 
                 ' The send result is stored on the document whether it is true or false.
-                Dim b As Boolean = Core.NETCore.Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting, txtEmailAdress.Text, SettingForPrint.Subject(PrintGroup), txtEmailObsah.Text, sPDF & ";" & sEdi & ";" & sItems)
+                Dim b As Boolean = Core.NETCore.Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting, txtEmailAdress.Text, SettingForPrint.Subject(PrintGroup), txtEmailObsah.Text, sPDF & ";" & sEdi & ";" & sItems & ";" & sApsi)
                 core.NETCore.Doklady.Vydane.Doklad.SentByEmail(iIDDoklad) = b
 
                 'smaze zdrojovy pdf doklad
@@ -267,6 +268,10 @@ Partial Public Class Tisk_Faktura
                 'smaze zdrojovy items doklad
                 Try
                     If IO.File.Exists(sItems) Then IO.File.Delete(sItems)
+                Catch
+                End Try
+                Try
+                    If IO.File.Exists(sApsi) Then IO.File.Delete(sApsi)
                 Catch
                 End Try
 
