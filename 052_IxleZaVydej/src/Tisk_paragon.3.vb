@@ -411,6 +411,11 @@ Partial Public Class Tisk_Paragon
             Exit Sub
 
         End If
+        If optUhradaRozvoz.Checked And cboRidic.SelectedItem Is Nothing Then
+            UI.MsgboxTranslated("Není vybrán řidič.", MsgBoxStyle.Information)
+            Me.DialogResult = Windows.Forms.DialogResult.None
+            Exit Sub
+        End If
 
 
         If OptKarta.Checked Then
