@@ -129,6 +129,7 @@ Public Class ctlPrijemce
         ' Both IDs are -1 when no row was read, and both are 0 when the columns are NULL. Either
         ' way the list selects "same as customer". A recipient of 0 or below that differs from the
         ' customer selects "other address".
+        Loaded = False
         If iIDOdberatel = iIDPrijemce Then
             Call NacistTypyPrijemce(-1) ''Stejna adresa jako odberatel
 
