@@ -321,6 +321,19 @@ Public Class VydejkyTests
         End Using
     End Sub
 
+    ''' <summary>A note of three items, none invoiced, is listed as invoiced to 0 %.</summary>
+    <Fact>
+    Public Sub VYDEJKY_ListsANoteOfThreeUninvoicedItemsAsNotInvoiced()
+        Dim ID = VydejkaOdberatele()
+        Dim K3 = Karta("T052D-3", 6)
+        Assert.True(Core.NETCore.Warehouse.Vydejka.CreateItem(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, ID, CInt(Value("SELECT ID_Produkt FROM SKLAD_Karty WHERE ID=@ID", K3)), K3, 1, 2, "", 40, 60, 60, 1, 0, False, -1, True) > 0)
+        Using F = OpenVydejky()
+            Dim R = Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(F, "Grd").Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(x) CInt(x.Cells("ID").Value) = ID)
+            Assert.Equal(3, CInt(R.Cells("Polozky").Value))
+            Assert.Equal(0.0, CDbl(R.Cells("FakturaceProcenta").Value))
+        End Using
+    End Sub
+
     ''' <summary>Manual invoicing from the list makes an invoice of the note's items, dated of supply today.</summary>
     <Fact>
     Public Sub VYDEJKY_Realizace_InvoicesTheSelectedNote()
