@@ -334,6 +334,24 @@ Public Class VydejkyTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The receiver panel (ctlPrijemce) of a note whose receiver is its customer, loaded again as the
+    ''' editor's reload loads it, keeps the address stored on the note.
+    ''' </summary>
+    <Fact>
+    Public Sub Prijemce_KeepsTheNotesAddressWhenLoadedAgain()
+        Dim ID = VydejkaOdberatele()
+        Value("UPDATE DOKLADY_Prijemky SET ID_Prijemce=ID_Dodavatel, Adresa_PRJ_Nazev=N'T052D příjemce' WHERE ID=@ID", ID)
+        Using F As New Form
+            Dim Ctl As New IxleZa.Vydej.ctlPrijemce
+            F.Controls.Add(Ctl)
+            F.Show()
+            Ctl.Nacist(ID, IxleZa.Vydej.ctlPrijemce.TableEnum.DOKLADY_Prijemky)
+            Ctl.Nacist(ID, IxleZa.Vydej.ctlPrijemce.TableEnum.DOKLADY_Prijemky)
+            Assert.Equal("T052D příjemce", Find(Of Ixleza.Controls.ITextEditor)(Ctl, "txtNazev").Text)
+        End Using
+    End Sub
+
     ''' <summary>Manual invoicing from the list makes an invoice of the note's items, dated of supply today.</summary>
     <Fact>
     Public Sub VYDEJKY_Realizace_InvoicesTheSelectedNote()
