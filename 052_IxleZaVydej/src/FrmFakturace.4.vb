@@ -407,6 +407,8 @@ Partial Public Class FrmFakturace
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            MainForm.GetNew.RaiseProgress()
+            EnableCtrl()
         Finally
             Database.Close(objReader, objCommand)
         End Try
@@ -518,6 +520,7 @@ Partial Public Class FrmFakturace
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            EnableCtrl()
             Return False
         Finally
             Database.Close(objReader, objCommand)
