@@ -821,9 +821,11 @@ Public Class FrmPokladna : Inherits IForm
                     ' The ID goes through Val, so a missing ID becomes 0 and the update matches no
                     ' document.
                     Dim cmd As New SqlCommand("UPDATE DOKLADY_PrijmoveDoklady SET PrintedOnFiskal=1 WHERE ID=" & Val(Grd.Selected.Rows(0).Cells("ID").Value & ""), Core.NETCore.Database.Connection)
-                    cmd.ExecuteNonQuery()
-
-                    Core.NETCore.Database.Close(cmd)
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        Core.NETCore.Database.Close(cmd)
+                    End Try
                     Nacist()
                 End If
 
@@ -831,9 +833,11 @@ Public Class FrmPokladna : Inherits IForm
 
                 If Ixleza.Controls.UI.MsgboxTranslated("Odstranit vybranému dokladu příznak ""Tisknuto přes fiskální modul""?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                     Dim cmd As New SqlCommand("UPDATE DOKLADY_PrijmoveDoklady SET PrintedOnFiskal=0 WHERE ID=" & Val(Grd.Selected.Rows(0).Cells("ID").Value & ""), Core.NETCore.Database.Connection)
-                    cmd.ExecuteNonQuery()
-
-                    Core.NETCore.Database.Close(cmd)
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        Core.NETCore.Database.Close(cmd)
+                    End Try
                     Nacist()
                 End If
 
