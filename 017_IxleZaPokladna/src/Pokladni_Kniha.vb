@@ -722,15 +722,21 @@ Public Class Pokladni_Kniha
                 If MsgboxTranslated("Nastavit vybranému dokladu příznak ""Tisknuto přes fiskální modul""?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                     ' Acts on the ID of the first selected row; Val turns a missing ID into 0.
                     Dim cmdSetFiskalFlag As New SqlClient.SqlCommand("UPDATE DOKLADY_PrijmoveDoklady SET PrintedOnFiskal=1 WHERE ID=" & Val(Grd.Selected.Rows(0).Cells("ID").Value & ""), Core.NETCore.Database.Connection)
-                    cmdSetFiskalFlag.ExecuteNonQuery()
-                    Core.NETCore.Database.Close(cmdSetFiskalFlag)
+                    Try
+                        cmdSetFiskalFlag.ExecuteNonQuery()
+                    Finally
+                        Core.NETCore.Database.Close(cmdSetFiskalFlag)
+                    End Try
                     Nacist()
                 End If
             Case "FiskalUnSetPrinted"
                 If MsgboxTranslated("Odstranit vybranému dokladu příznak ""Tisknuto přes fiskální modul""?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                     Dim cmdSetFiskalFlag As New SqlClient.SqlCommand("UPDATE DOKLADY_PrijmoveDoklady SET PrintedOnFiskal=0 WHERE ID=" & Val(Grd.Selected.Rows(0).Cells("ID").Value & ""), Core.NETCore.Database.Connection)
-                    cmdSetFiskalFlag.ExecuteNonQuery()
-                    Core.NETCore.Database.Close(cmdSetFiskalFlag)
+                    Try
+                        cmdSetFiskalFlag.ExecuteNonQuery()
+                    Finally
+                        Core.NETCore.Database.Close(cmdSetFiskalFlag)
+                    End Try
                     Nacist()
                 End If
         End Select
