@@ -256,6 +256,34 @@ Public Class VydejkyTests
         Assert.Equal(240.0, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID=@ID", Faktura)))
         Assert.Equal(Doprava, CInt(Value("SELECT ID_Doprava FROM DOKLADY WHERE ID=@ID", Faktura)))
     End Sub
+
+    ''' <summary>
+    ''' A note without transport (its group listed with -1 for it) is found again by Start and invoiced.
+    ''' </summary>
+    <Fact>
+    Public Sub SpravceFakturace_InvoicesANoteWithoutTransport()
+        Dim Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (N'T052D odběratel') SELECT SCOPE_IDENTITY()"))
+        Dim ID = Vydejka(Karta("T052D-F1", 6), Karta("T052D-F2", 6), Odberatel)
+        Using Frm As New IxleZa.Vydej.FrmFakturace_Automaticka
+            Frm.Show()
+            Find(Of Ixleza.Controls.IStandardButton)(Frm, "BtnRefresh").PerformClick()
+            Application.DoEvents()
+            Dim Grd = Find(Of Core.IxleZaGrid)(Frm, "Grd")
+            Dim Radek = Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID_Dodavatel").Value) = Odberatel)
+            Assert.Equal(-1, CInt(Radek.Cells("ID_Doprava").Value))
+            Radek.Selected = True
+            Using Tick As New Timer With {.Interval = 100}
+                AddHandler Tick.Tick, Sub()
+                                          Dim Dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(d) d.Visible AndAlso d.Modal)
+                                          If Dlg IsNot Nothing Then Dlg.DialogResult = DialogResult.Yes
+                                      End Sub
+                Tick.Start()
+                Find(Of Ixleza.Controls.IStandardButton)(Frm, "BtnStart").PerformClick()
+                Tick.Stop()
+            End Using
+        End Using
+        Assert.True(Core.NETCore.Warehouse.Vydejka.IDDoklad(ID) > 0)
+    End Sub
 #End Region
 
 #Region "Delivery-note list and manual invoicing"
