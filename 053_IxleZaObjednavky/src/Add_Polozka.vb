@@ -13,6 +13,7 @@ Partial Class Add_Polozka
     Private iReadOnly As Boolean = False
     Private Loaded As Boolean = False
     Private iReadOnlyMsg As String = ""
+    Private iUlozeno As Boolean = False
     Private iIDMena As Integer = -1
     Private iIDMenaCizi As Integer = -1
     Private iKurz As Double = 1.0
@@ -145,11 +146,12 @@ Partial Class Add_Polozka
     End Sub
     ''' <summary>
     ''' This only updates an existing row, so the line must already be in OBJEDNAVKY_Polozky,
-    ''' even in add mode. Exceptions are reported and not rethrown, so the closing handler still
-    ''' lets the form close.
+    ''' even in add mode. Exceptions are reported and not rethrown; iUlozeno stays False, so the
+    ''' closing handler keeps the form open.
     ''' </summary>
     Private Sub Ulozit()
 
+        Me.iUlozeno = False
         Try
 
             Dim ocmd As SqlCommand = New SqlCommand( _
@@ -220,6 +222,7 @@ Partial Class Add_Polozka
 
             ' Prices are saved after the line row has been updated and logged.
             Me.CtlCeny1.Ulozit(Me.ID)
+            Me.iUlozeno = True
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
@@ -348,8 +351,8 @@ Partial Class Add_Polozka
 
     End Function
     ''' <summary>
-    ''' OK and Retry both validate and save, and a failed validation cancels the close so the
-    ''' user can correct the input. Any other result in add mode removes the row that already
+    ''' OK and Retry both validate and save, and a failed validation or save cancels the close so
+    ''' the user can correct the input. Any other result in add mode removes the row that already
     ''' exists for the new line.
     ''' </summary>
     Private Sub Add_Polozka_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
@@ -359,6 +362,7 @@ Partial Class Add_Polozka
             Case System.Windows.Forms.DialogResult.OK
                 If ValidateForm() = True Then
                     Call Ulozit()
+                    If Me.iUlozeno = False Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
@@ -366,6 +370,7 @@ Partial Class Add_Polozka
             Case System.Windows.Forms.DialogResult.Retry
                 If ValidateForm() = True Then
                     Call Ulozit()
+                    If Me.iUlozeno = False Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
