@@ -125,7 +125,7 @@ Public Class ctlCommitReleaseByCustomer
             If ListofCommited = "" Then Exit Sub
 
             'Release N
-            Disposer.CommandText = "
+            Disposer.CommandText = "SET XACT_ABORT ON; BEGIN TRAN 
  DECLARE @Polozky TABLE (ID bigint) 
  INSERT INTO  @Polozky 
  SELECT       DISTINCT Polozky.ID 
@@ -218,7 +218,7 @@ Public Class ctlCommitReleaseByCustomer
                 ' with 10 ordered, 2 delivered and 5 prepared, Mnozstvi_Zruseno becomes 3.
                 Disposer.CommandText &= " 
  UPDATE       OBJEDNAVKY_Polozky 
- SET          OBJEDNAVKY_Polozky.Mnozstvi_Zruseno = OBJEDNAVKY_Polozky.Mnozstvi - OBJEDNAVKY_Polozky.Mnozstvi_Dodano - dtbl.MnozstviCommited 
+ SET          OBJEDNAVKY_Polozky.Mnozstvi_Zruseno = OBJEDNAVKY_Polozky.Mnozstvi - isnull(OBJEDNAVKY_Polozky.Mnozstvi_Dodano, 0.0) - dtbl.MnozstviCommited 
  FROM         OBJEDNAVKY_Polozky 
  INNER JOIN   ( 
               SELECT      op.ID, 
@@ -278,6 +278,7 @@ Public Class ctlCommitReleaseByCustomer
               ) 
  "
 
+            Disposer.CommandText &= " COMMIT TRAN "
             Disposer.ExecuteNonQuery()
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
