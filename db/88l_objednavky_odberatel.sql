@@ -144,6 +144,10 @@ ALTER TABLE OBJEDNAVKY_Polozky_Release ADD
     IDUserExpeditionStatusChange int NULL
 GO
 
+-- The release commit (ctlCommitReleaseByCustomer, BySupplier) reads what remains of an item.
+ALTER TABLE OBJEDNAVKY_Polozky ADD Mnozstvi_Zbyva float NULL
+GO
+
 -- What the realisation reads of an order (its own final document and its type) and of its items
 -- (pro-forma delivery note, sort order, forced release).
 ALTER TABLE OBJEDNAVKY ADD
