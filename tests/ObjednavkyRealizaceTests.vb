@@ -164,4 +164,35 @@ Public Class ObjednavkyRealizaceTests
             Value("DELETE FROM OBJEDNAVKY_Polozky_Release WHERE IDPolozka IN (SELECT ID FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID)", ID)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub OBJEDNAVKY_REALIZACE_CommitByCustomerLeavesTheOrdersItsListLeavesOut()
+        ' A release of 5 with 3 prepared on today's order; one of 4 on an order due in five days, which the list leaves out.
+        Dim Dnes = CustomerOrder(5), Pozdeji = CustomerOrder(4)
+        Value("UPDATE OBJEDNAVKY SET Termin=dateadd(day, 5, getdate()) WHERE ID=@ID", Pozdeji)
+        Dim Release = Function(ID As Integer) CInt(Value("INSERT INTO OBJEDNAVKY_Polozky_Release (IDPolozka, IDSklad, Mnozstvi) SELECT ID, " & S.IDSklad & ", Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID; SELECT SCOPE_IDENTITY()", ID))
+        Dim A = Release(Dnes), B = Release(Pozdeji)
+        Value("INSERT INTO OBJEDNAVKY_Polozky_TransportPrepare (IDPolozkaObjednavky, IDPolozkaRelease, Mnozstvi) SELECT IDPolozka, ID, 3 FROM OBJEDNAVKY_Polozky_Release WHERE ID=@ID", A)
+        Try
+            Using F As New frmCommitRelease
+                F.Show()
+                Find(Of Ixleza.Controls.ITabControl)(F, "ITabControl1").Tabs("ByCustomer").Selected = True
+                Dim C = Find(Of ctlCommitReleaseByCustomer)(F, "CtlCommitReleaseByCustomer1")
+                Dim Grid = Find(Of UltraGrid)(C, "Grd")
+                Dim Till = Now.AddSeconds(15)
+                Do Until Grid.Rows.Cast(Of UltraGridRow).Any(Function(r) Val(r.Cells("ID").Value & "") = IDOdberatel) OrElse Now > Till
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                Loop
+                Grid.Rows.Cast(Of UltraGridRow).Single(Function(r) Val(r.Cells("ID").Value & "") = IDOdberatel).Selected = True
+                Dim Bar = DirectCast(C.GetType.GetProperty("IToolbar1", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(C), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+                GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Bar.Tools("Commit")})
+            End Using
+            ' The shown release becomes what was prepared and is committed, the rest of its item cancelled; the later order stays as it was.
+            Dim Stav = Function(ID As Integer) CStr(Value("SELECT concat(R.Mnozstvi, ' ', P.Mnozstvi_Zruseno, CASE WHEN R.DateCommited IS NULL THEN ' open' ELSE ' committed' END) FROM OBJEDNAVKY_Polozky_Release R JOIN OBJEDNAVKY_Polozky P ON P.ID=R.IDPolozka WHERE R.ID=@ID", ID))
+            Assert.Equal({"3 2 committed", "4 0 open"}, {Stav(A), Stav(B)})
+        Finally
+            Value("DELETE FROM OBJEDNAVKY_Polozky_TransportPrepare WHERE IDPolozkaRelease IN (" & A & ", " & B & "); DELETE FROM OBJEDNAVKY_Polozky_Release WHERE ID IN (" & A & ", " & B & ")")
+        End Try
+    End Sub
 End Class
