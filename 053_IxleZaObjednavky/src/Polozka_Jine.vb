@@ -109,8 +109,8 @@ Public Class Polozka_Jine
     ''' Nothing.
     ''' </summary>
     Private Sub Ulozit()
+        Dim cmd As SqlCommand = Nothing
         Try
-            Dim cmd As SqlCommand
 
             cmd = New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET " & _
                                  "ID_TypPolozky=" & 2 & ", " & _
@@ -132,10 +132,11 @@ Public Class Polozka_Jine
                                       "Poznamka='" & Database.CorrectSQLString(TxtPoznamka.Text, 400) & "' " & _
                                       " where ID = " & iID, Database.Connection)
             cmd.ExecuteNonQuery()
-            Database.Close(cmd)
 
         Catch e As System.Exception
             NETCore.UI.ErrorHandler.HandleErr(e, System.Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            If cmd IsNot Nothing Then Database.Close(cmd)
         End Try
     End Sub
 
