@@ -155,6 +155,7 @@ Partial Public Class Objednavka_Odberatel
         Application.DoEvents()
 
         Dim cnn As New Core.IxlezaSQLCommand
+        Ulozeno = False
 
         Try
             ' If neither dispatch option is checked, immediate dispatch (1) is saved.
@@ -227,6 +228,7 @@ Partial Public Class Objednavka_Odberatel
 
             ' The recipient is saved last and is skipped if any earlier step throws.
             CtlPrijemce1.UlozitPrijemce()
+            Ulozeno = True
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
@@ -243,12 +245,12 @@ Partial Public Class Objednavka_Odberatel
     End Sub 'Uloží záznam
 
     ''' <summary>
-    ''' The form closes even if the save failed, since the save reports its own errors.
+    ''' The form closes only after a successful save; the save reports its own errors.
     ''' </summary>
     Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles BtnOK.Click
 
         Ulozit()
-        Close()
+        If Ulozeno Then Close()
 
     End Sub
 
@@ -291,6 +293,7 @@ Partial Public Class Objednavka_Odberatel
                                 "Přejete si nyní objenávku uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes) Then _
                                                                                 Exit Sub
                 Ulozit()
+                If Not Ulozeno Then Exit Sub
                 ' Once a new order has been saved for printing, it is no longer treated as new, so
                 ' a later cancel keeps it instead of deleting it.
                 AddNewMode = False

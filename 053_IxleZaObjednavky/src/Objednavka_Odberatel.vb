@@ -7,6 +7,7 @@ Partial Public Class Objednavka_Odberatel
     ''' </summary>
     Private Loaded As Boolean = False
     Private AddNewMode As Boolean = False
+    Private Ulozeno As Boolean = False
     Private iMeziskladova As Boolean = False
     Private iIDSkladZdroj As Integer = -1
 
