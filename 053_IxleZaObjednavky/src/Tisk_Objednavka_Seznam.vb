@@ -53,8 +53,8 @@ Public Class Tisk_Objednavka_Seznam
             End If
 
             Application.DoEvents()
-        Catch
-
+        Catch ex As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
         Try
             ' Preselects the printer saved for the chosen template. If no template is selected or
@@ -147,7 +147,11 @@ Public Class Tisk_Objednavka_Seznam
     End Sub
 
     Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
-        Print()
+        Try
+            Print()
+        Catch
+            UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+        End Try
     End Sub
 
     Private Sub BtnNahled_Click(sender As System.Object, e As System.EventArgs) Handles BtnNahled.Click
@@ -159,7 +163,7 @@ Public Class Tisk_Objednavka_Seznam
             End If
 
         Catch
-            ' Preview errors are shown to the user. Errors in Print are not caught here.
+            ' Preview errors are shown to the user, as btnPrint_Click shows those of Print.
             UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
