@@ -195,6 +195,26 @@ Public Class ObjednavkyTests
     End Sub
 
     <Fact>
+    Public Sub OBJED_DODAV_StornoKeepsTheSupplierThatOrdersThroughAnIntermediary()
+        Dim IDProstrednik = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel) VALUES (N'Test 053 Prostrednik', 1); SELECT SCOPE_IDENTITY()"))
+        Value("UPDATE SYSTEM_Kontakty SET ID_Prostrednik=" & IDProstrednik & " WHERE ID=@ID", IDDodavatel)
+        Dim ID = Core.NETCore.Objednavky.Dodavatele.Objednavka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, IDDodavatel, 1, 1.0)
+        Try
+            Using L = OpenOrders()
+                Core.NETCore.Objednavky.Dodavatele.Objednavka.GetInterface.Open(L, ID)
+                Application.DoEvents()
+                Dim Editor = Application.OpenForms.OfType(Of ObjednavkaDodavatel).Last(Function(f) f.Visible)
+                Dialogs(Sub() Find(Of Button)(Editor, "BtnStorno").PerformClick(), Sub(f) f.Close())
+            End Using
+            ' Closed with "Zavřít": the order keeps its supplier, the intermediary takes over only on OK.
+            Assert.Equal(IDDodavatel, CInt(Value("SELECT ID_Kontakt FROM OBJEDNAVKY WHERE ID=@ID", ID)))
+        Finally
+            Value("DELETE FROM OBJEDNAVKY WHERE ID=@ID", ID)
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", IDProstrednik)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub OBJED_DODAV_WizardWantsASupplier()
         Using L = OpenOrders()
             Dim W = StartWizard(L)
