@@ -17,6 +17,7 @@ Public Class Polozka_Jine
     Private iIDMenaCizi As Integer = -1
 
     Private iPrijatoNaSklad As Boolean = False
+    Private iUlozeno As Boolean = False
 
     Public Sub New(ByVal ID As Integer, ByVal IDObjednavka As Integer, ByVal IDDodavatel As Integer, ByVal AddNewMode As Boolean, ByVal IDMena As Integer, ByVal IDMenaCizi As Integer, ByVal Kurz As Double)
         MyBase.New()
@@ -104,12 +105,13 @@ Public Class Polozka_Jine
 
     ''' <summary>
     ''' Only updates the existing row by iID and never inserts, so the row must already exist, in
-    ''' new mode too. Errors go to HandleErr and are not rethrown, so the Closing handler still lets
-    ''' the dialog close. This includes the case where no unit is selected and SelectedItem is
-    ''' Nothing.
+    ''' new mode too. Errors go to HandleErr and are not rethrown; iUlozeno stays False, so the
+    ''' Closing handler keeps the dialog open. This includes the case where no unit is selected and
+    ''' SelectedItem is Nothing.
     ''' </summary>
     Private Sub Ulozit()
         Dim cmd As SqlCommand = Nothing
+        iUlozeno = False
         Try
 
             cmd = New SqlCommand("UPDATE OBJEDNAVKY_Polozky SET " & _
@@ -132,6 +134,7 @@ Public Class Polozka_Jine
                                       "Poznamka='" & Database.CorrectSQLString(TxtPoznamka.Text, 400) & "' " & _
                                       " where ID = " & iID, Database.Connection)
             cmd.ExecuteNonQuery()
+            iUlozeno = True
 
         Catch e As System.Exception
             NETCore.UI.ErrorHandler.HandleErr(e, System.Reflection.MethodBase.GetCurrentMethod)
@@ -227,16 +230,18 @@ Public Class Polozka_Jine
     End Sub
 
     ''' <summary>
-    ''' OK and Retry both validate and then save. If validation fails, the close is cancelled and
-    ''' the dialog stays open. Retry goes back to the caller as the "save and new" result. Cancel,
-    ''' including Escape through CancelButton, deletes the row only in new mode.
+    ''' OK and Retry both validate and then save. If validation or the save fails, the close is
+    ''' cancelled and the dialog stays open. Retry goes back to the caller as the "save and new"
+    ''' result. Cancel, including Escape through CancelButton, deletes the row only in new mode.
     ''' </summary>
     Private Sub Add_Polozka_Zbozi_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() = True Then Ulozit() Else e.Cancel = True
+            If Not iUlozeno Then e.Cancel = True
         End If
         If Me.DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() = True Then Ulozit() Else e.Cancel = True
+            If Not iUlozeno Then e.Cancel = True
         End If
         If Me.DialogResult = Windows.Forms.DialogResult.Cancel Then
             If AddNewMode Then DeleteOnCancelNew()

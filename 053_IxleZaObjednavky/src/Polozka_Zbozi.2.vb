@@ -93,6 +93,7 @@ Partial Public Class Polozka_Zbozi
     End Sub
     Private Sub Ulozit()
         Dim cmd As SqlClient.SqlCommand = Nothing
+        iUlozeno = False
         Try
 
             With Me
@@ -129,6 +130,7 @@ Partial Public Class Polozka_Zbozi
                 cmd.Parameters.AddWithValue("@Cizi_Znacka", Me.[Polozka_Minicross1].Znacka & "")
                 cmd.Parameters.AddWithValue("@Cizi_Prefix", Me.[Polozka_Minicross1].Prefix & "")
                 cmd.ExecuteNonQuery()
+                iUlozeno = True
             End With
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)

@@ -10,14 +10,15 @@ Partial Public Class Polozka_Zbozi
     End Sub
 
     ''' <summary>
-    ''' Both OK and Retry validate and save. If validation fails, the close is cancelled and the
-    ''' dialog stays open. For a new line, Cancel deletes it. Any other result neither saves nor
+    ''' Both OK and Retry validate and save. If validation or the save fails, the close is cancelled
+    ''' and the dialog stays open. For a new line, Cancel deletes it. Any other result neither saves nor
     ''' deletes.
     ''' </summary>
     Private Sub Add_Polozka_Zbozi_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If Not iUlozeno Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -25,6 +26,7 @@ Partial Public Class Polozka_Zbozi
         If Me.DialogResult = Windows.Forms.DialogResult.Retry Then
             If ValidateForm() Then
                 Ulozit()
+                If Not iUlozeno Then e.Cancel = True
             Else
                 e.Cancel = True
             End If

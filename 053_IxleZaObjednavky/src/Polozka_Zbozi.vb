@@ -6,6 +6,7 @@ Partial Public Class Polozka_Zbozi
     Inherits Ixleza.Controls.IForm
 
     Private AddNewMode As Boolean = False
+    Private iUlozeno As Boolean = False
     Private Loaded As Boolean = False
 
     ''' <summary>
