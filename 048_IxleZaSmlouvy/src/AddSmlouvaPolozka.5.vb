@@ -137,10 +137,10 @@ Partial Public Class AddSmlouvaPolozka
                     Me.BtnUnlock7.Enabled = False
                 End If
             End If
-            Database.Close(dr, cmd)
         Catch ex As Exception
             UI.MsgboxTranslated("Chyba při načítání stavu zpracování dokladu : " & Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
-            If dr IsNot Nothing AndAlso Not dr.IsClosed Then Database.Close(dr, cmd)
+        Finally
+            If cmd IsNot Nothing Then Database.Close(dr, cmd)
         End Try
     End Sub
 
