@@ -695,8 +695,10 @@ Public Class ctlObjednavky
             UltraToolbarsManager1.Tools("PrintList").SharedProps.Enabled = True
             ' The partner print stays disabled unless a customer has been set, even when rows
             ' exist.
-            If IDOdberatel <> -1 Then
+            If IDOdberatel > 0 Then
                 UltraToolbarsManager1.Tools("PrintListPartner").SharedProps.Enabled = True
+            Else
+                UltraToolbarsManager1.Tools("PrintListPartner").SharedProps.Enabled = False
             End If
         Else
             UltraToolbarsManager1.Tools("PrintList").SharedProps.Enabled = False
@@ -743,8 +745,11 @@ Public Class ctlObjednavky
     ''' </summary>
     Public Sub AddMnozstviDodano(ByVal IDPolozka As Integer, ByVal MJ As Double)
         Dim Command As New SqlClient.SqlCommand("UPDATE OBJEDNAVKY_Polozky SET Mnozstvi_Dodano=Mnozstvi_Dodano + " & cSQLnum(MJ) & " where ID=" & IDPolozka, Connection)
-        Command.ExecuteNonQuery()
-        Close(Command)
+        Try
+            Command.ExecuteNonQuery()
+        Finally
+            Close(Command)
+        End Try
     End Sub
 
     ''' <summary>
@@ -842,6 +847,7 @@ Public Class ctlObjednavky
                     Nacist()
             End Select
         Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
 
