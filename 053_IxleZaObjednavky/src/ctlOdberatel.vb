@@ -72,36 +72,39 @@ Public Class ctlOdberatel
                Core.NETCore.Database.Connection)
         cmd.Parameters.AddWithValue("@ID", Me.IDDoklad)
         Dim dt As SqlClient.SqlDataReader = cmd.ExecuteReader()
-        If dt.Read Then
-            iIDOdberatel = dt("IDOdberatel") & ""
-            ' Appending "" turns a DBNull column into an empty string, so missing values show as
-            ' blank.
-            Me.txtNazev.Text = dt("Adresa_ODB_Nazev") & ""
-            Me.txtAdresa.Text = dt("Adresa_ODB_Ulice") & ""
-            Me.txtMesto.Text = dt("Adresa_ODB_Mesto") & ""
-            Me.txtPSC.Text = dt("Adresa_ODB_PSC") & ""
-            Me.txtStat.Text = dt("Adresa_ODB_Stat") & ""
-            Me.txtICO.Text = dt("Adresa_ODB_ICO") & ""
-            Me.txtDIC.Text = dt("Adresa_ODB_DIC") & ""
-            Me.txtTelefon.Text = dt("ODB_Telefon") & ""
-            Me.txtBankUcet.Text = dt("ODB_Banka_Ucet") & ""
-            Me.txtBanka.Text = dt("ODB_Banka_Nazev") & ""
-        Else
-            ' With no row, the ID goes back to -1, so the card button reports the partner as not
-            ' registered.
-            iIDOdberatel = -1
-            Me.txtNazev.Text = ""
-            Me.txtAdresa.Text = ""
-            Me.txtMesto.Text = ""
-            Me.txtPSC.Text = ""
-            Me.txtStat.Text = ""
-            Me.txtICO.Text = ""
-            Me.txtDIC.Text = ""
-            Me.txtTelefon.Text = ""
-            Me.txtBankUcet.Text = ""
-            Me.txtBanka.Text = ""
-        End If
-        Core.NETCore.Database.Close(dt, cmd)
+        Try
+            If dt.Read Then
+                If IsDBNull(dt("IDOdberatel")) Then iIDOdberatel = -1 Else iIDOdberatel = CInt(dt("IDOdberatel"))
+                ' Appending "" turns a DBNull column into an empty string, so missing values show as
+                ' blank.
+                Me.txtNazev.Text = dt("Adresa_ODB_Nazev") & ""
+                Me.txtAdresa.Text = dt("Adresa_ODB_Ulice") & ""
+                Me.txtMesto.Text = dt("Adresa_ODB_Mesto") & ""
+                Me.txtPSC.Text = dt("Adresa_ODB_PSC") & ""
+                Me.txtStat.Text = dt("Adresa_ODB_Stat") & ""
+                Me.txtICO.Text = dt("Adresa_ODB_ICO") & ""
+                Me.txtDIC.Text = dt("Adresa_ODB_DIC") & ""
+                Me.txtTelefon.Text = dt("ODB_Telefon") & ""
+                Me.txtBankUcet.Text = dt("ODB_Banka_Ucet") & ""
+                Me.txtBanka.Text = dt("ODB_Banka_Nazev") & ""
+            Else
+                ' With no row, the ID goes back to -1, so the card button reports the partner as not
+                ' registered.
+                iIDOdberatel = -1
+                Me.txtNazev.Text = ""
+                Me.txtAdresa.Text = ""
+                Me.txtMesto.Text = ""
+                Me.txtPSC.Text = ""
+                Me.txtStat.Text = ""
+                Me.txtICO.Text = ""
+                Me.txtDIC.Text = ""
+                Me.txtTelefon.Text = ""
+                Me.txtBankUcet.Text = ""
+                Me.txtBanka.Text = ""
+            End If
+        Finally
+            Core.NETCore.Database.Close(dt, cmd)
+        End Try
     End Sub
 
     Private Sub txtNazev_EditorButtonClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles txtNazev.EditorButtonClick
