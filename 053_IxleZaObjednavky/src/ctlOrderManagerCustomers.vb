@@ -190,7 +190,7 @@ Public Class ctlOrderManagerCustomers
     Private Sub grd_CellChange(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles Grd.CellChange
         ' Update commits the row's pending edit to its data source before the row state is
         ' recomputed.
-        If e.Cell.Column.Key = "Objednat" Then
+        If e.Cell.Column.Key = "MJObjednat" OrElse e.Cell.Column.Key = "WorkStateID" Then
             e.Cell.Row.Update()
             RefreshRowState(e.Cell.Row)
         ElseIf e.Cell.Column.Key = "Zpracovat" Then
@@ -217,11 +217,11 @@ Public Class ctlOrderManagerCustomers
 
     Private Sub RefreshRowState(ByVal RefreshRow As UltraGridRow)
         Dim Total As Double
-        ' Sums Objednat over all rows that share the refreshed row's ID. Val turns empty or null
+        ' Sums MJObjednat over all rows that share the refreshed row's order item. Val turns empty or null
         ' cells into 0.
         For Each r As UltraGridRow In Grd.Rows
-            If r.Cells("ID").Value = RefreshRow.Cells("ID").Value Then
-                Total += Val(r.Cells("Objednat").Value & "")
+            If r.Cells("IDPolozkaObjednavky").Value = RefreshRow.Cells("IDPolozkaObjednavky").Value Then
+                Total += Val(r.Cells("MJObjednat").Value & "")
             End If
         Next
 
@@ -687,18 +687,18 @@ Public Class ctlOrderManagerCustomers
                 Grd.PerformAction(UltraGridAction.ExitEditMode)
                 Grd.PerformAction(UltraGridAction.AboveCell)
                 e.Handled = True
-                Grd.PerformAction(UltraGridAction.FirstColumn)
+                Grd.PerformAction(UltraGridAction.EnterEditMode)
             Case Keys.Down
                 Grd.PerformAction(UltraGridAction.ExitEditMode)
                 Grd.PerformAction(UltraGridAction.BelowCell)
                 e.Handled = True
-                Grd.PerformAction(UltraGridAction.FirstColumn)
+                Grd.PerformAction(UltraGridAction.EnterEditMode)
             ' Enter moves down like the Down arrow, so quantities can be typed row after row.
             Case Keys.Return
                 Grd.PerformAction(UltraGridAction.ExitEditMode)
                 Grd.PerformAction(UltraGridAction.BelowCell)
                 e.Handled = True
-                Grd.PerformAction(UltraGridAction.FirstColumn)
+                Grd.PerformAction(UltraGridAction.EnterEditMode)
         End Select
     End Sub
 
