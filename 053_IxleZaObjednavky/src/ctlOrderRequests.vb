@@ -107,7 +107,7 @@ Public Class ctlOrderRequests
 
     ''' <summary>
     ''' A failed attempt is retried up to three more times, 300 ms apart. After the fourth failure
-    ''' the loop ends with e.Result never set.
+    ''' the exception is rethrown with e.Result never set.
     ''' </summary>
     Private Sub BGWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BGWorker.DoWork
         Dim retryCount As Integer = 1
@@ -242,7 +242,7 @@ Public Class ctlOrderRequests
                     retryCount += 1
                     System.Threading.Thread.Sleep(300)
                 Else
-                    Exit Do
+                    Throw
                 End If
             Finally
                 BGWorker.ReportProgress(100)
@@ -261,6 +261,8 @@ Public Class ctlOrderRequests
             Dim rd As System.Data.SqlClient.SqlDataReader
 
             If Me.IsDisposed Then Exit Sub
+            If e.Error IsNot Nothing Then ErrorHandler.HandleErr(e.Error, System.Reflection.MethodBase.GetCurrentMethod())
+            If e.Error IsNot Nothing OrElse e.Cancelled Then Exit Sub
 
             lstOrders.Enabled = False
 
@@ -284,7 +286,7 @@ Public Class ctlOrderRequests
                     Dim DS As String = ""
                     If DT.Day = Now.Day And DT.Month = Now.Month And DT.Year = Now.Year Then
                         DS = Translator.LocalizedStringByKey("<LS:512#>") & " " & Format(DT, "HH:mm")
-                    ElseIf DT.Day = Now.Day - 1 And DT.Month = Now.Month And DT.Year = Now.Year Then
+                    ElseIf DT.Date = Now.Date.AddDays(-1) Then
                         DS = Translator.LocalizedStringByKey("<LS:513#>") & " " & Format(DT, "HH:mm")
                     Else
                         DS = Format(DT, "dd.MM.yyyy HH:mm")
@@ -431,25 +433,27 @@ Public Class ctlOrderRequests
                                     ' reported and the loop goes on, so the order can be committed
                                     ' with fewer lines than were selected.
                                     Dim IDItem As Integer = CInt(Val((lstOrders.SelectedItems(CodeStep).Tag & "")))
-                                    Try
-                                        cmDetail = New SqlClient.SqlCommand("SELECT * FROM OBJEDNAVKY_Polozky WHERE ID=" & IDItem, Database.Connection)
-                                        rdDetail = cmDetail.ExecuteReader
-                                        If rdDetail.Read Then
-                                            Dim IDProduktItems As Integer = CInt(Val((rdDetail("ID_Produkt") & "")))
-                                            Dim IDSKL As Integer = Core.NETCore.Warehouse.SkladoveKarty.Karta.GetID(IDProduktItems, IDSel, False)
-                                            Dim IDSkup As Integer = Produkty.Produkt.IDSkupina(IDProduktItems)
-                                            Dim Qty As Double = cSysnum((lstOrders.SelectedItems(CodeStep).SubItems(2).Value & ""))
-                                            Dodavatele.Objednavka.CreateItem(IDSel, IDSklad, IDSkup, IDSKL, Qty, IDItem, True)
-                                        End If
+                                    If Not Setting.SettingForObjednavky.PausedItems OrElse Core.NETCore.Objednavky.Odberatele.Objednavka.WorkStateID(IDItem) = 0 Then
+                                        Try
+                                            cmDetail = New SqlClient.SqlCommand("SELECT * FROM OBJEDNAVKY_Polozky WHERE ID=" & IDItem, Database.Connection)
+                                            rdDetail = cmDetail.ExecuteReader
+                                            If rdDetail.Read Then
+                                                Dim IDProduktItems As Integer = CInt(Val((rdDetail("ID_Produkt") & "")))
+                                                Dim IDSKL As Integer = Core.NETCore.Warehouse.SkladoveKarty.Karta.GetID(IDProduktItems, IDSel, False)
+                                                Dim IDSkup As Integer = Produkty.Produkt.IDSkupina(IDProduktItems)
+                                                Dim Qty As Double = cSysnum((lstOrders.SelectedItems(CodeStep).SubItems(2).Value & ""))
+                                                Dodavatele.Objednavka.CreateItem(IDSel, IDSklad, IDSkup, IDSKL, Qty, IDItem, True)
+                                            End If
 
-                                    Catch ex As Exception
-                                        ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
-                                    Finally
-                                        If cmDetail IsNot Nothing Then
+                                        Catch ex As Exception
+                                            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+                                        Finally
+                                            If cmDetail IsNot Nothing Then
 
-                                            Database.Close(rdDetail, cmDetail)
-                                        End If
-                                    End Try
+                                                Database.Close(rdDetail, cmDetail)
+                                            End If
+                                        End Try
+                                    End If
 
                                 Next
 
@@ -474,7 +478,7 @@ Public Class ctlOrderRequests
 
                                     For CodeStep As Integer = 0 To lstOrders.SelectedItems.Count - 1
 
-                                        If lstOrders.SelectedItems(CodeStep).SubItems("skupina").Value.ToString.Trim.Equals(TextKText) Then
+                                        If lstOrders.SelectedItems(CodeStep).SubItems("skupina").Value.ToString.Trim.Equals(TextKText) AndAlso (Not Setting.SettingForObjednavky.PausedItems OrElse Core.NETCore.Objednavky.Odberatele.Objednavka.WorkStateID(CInt(Val((lstOrders.SelectedItems(CodeStep).Tag & "")))) = 0) Then
                                             Dim IDItem As Integer = CInt(Val((lstOrders.SelectedItems(CodeStep).Tag & "")))
                                             Try
                                                 cmDetail = New SqlClient.SqlCommand("SELECT * FROM OBJEDNAVKY_Polozky WHERE ID=" & IDItem, Database.Connection)
@@ -522,7 +526,7 @@ Public Class ctlOrderRequests
                                 ' "(PausedItems and state 0) or PausedItems off": with the setting
                                 ' on, paused lines are skipped. Neither operator short-circuits,
                                 ' so WorkStateID is queried even when the setting is off. This
-                                ' pause check exists only in the single-group branch.
+                                ' pause check is applied in the multi-group branches too.
                                 If Setting.SettingForObjednavky.PausedItems And Core.NETCore.Objednavky.Odberatele.Objednavka.WorkStateID(IDItem) = 0 _
                                Or Not Setting.SettingForObjednavky.PausedItems Then
                                     Try
@@ -564,6 +568,7 @@ Public Class ctlOrderRequests
                     If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
                         InitListAsync()
                     End If
+                    frm.Dispose()
 
                 Case "Neobjednavat"
                     If Ixleza.Controls.UI.MsgboxTranslated("Opravdu neobjednávat označené položky u dodavatele?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
@@ -660,9 +665,8 @@ Public Class ctlOrderRequests
             End Select
 
         Catch ex As Exception
-            ' Errors are reported only for New and NewFast. Failures of the other tools end here
-            ' without a message.
-            If e.Tool.Key = "New" Or e.Tool.Key = "NewFast" Then ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            ' Errors of every tool are reported here.
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
             StopAndPreventRefres(False) = False
         End Try
