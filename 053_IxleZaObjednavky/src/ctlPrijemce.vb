@@ -145,6 +145,7 @@ Public Class ctlPrijemce
     End Sub
 
     Private Sub NacistTypyPrijemce(ByVal SelectedID As Integer)
+        CboTypPrijemce.Items.Clear()
         CboTypPrijemce.Items.Add(-1, "Adresa příjemce je stejná jako odběratele")
 
         ' Only contacts flagged as branches whose ID_Centraly is the customer are listed.
