@@ -21,12 +21,18 @@ Public Class frmGetOnlineWSState
         Dim i As Integer = 1
 
         For Each supplierList As Integer In iSupplierList
+            Dim prevControler As OnlineWSController = WSControler
             cSupplier = Partner.Nazev(supplierList)
             cCurrent = i
 
             ' Reassigning this WithEvents field unhooks the handlers from the previous controller,
-            ' so only the newest one raises events here.
+            ' so they are attached to it again below.
             WSControler = New OnlineWSController(Core.NETCore.Partneri.Dodavatel.Dodavatel.OnlineWSType(supplierList), Core.NETCore.Partneri.Dodavatel.Dodavatel.OnlineWSConfiguration(supplierList, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko))
+            If i > 1 AndAlso prevControler IsNot Nothing Then
+                AddHandler prevControler.AsyncLoadStart, AddressOf WSControler_AsyncLoadStart
+                AddHandler prevControler.AsyncLoadProgress, AddressOf WSControler_AsyncLoadProgress
+                AddHandler prevControler.AsyncLoadEnd, AddressOf WSControler_AsyncLoadEnd
+            End If
 
             Dim reqList As New List(Of wsStateRequestItem)
 
