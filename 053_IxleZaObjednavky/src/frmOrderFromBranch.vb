@@ -15,6 +15,8 @@ Public Class frmOrderFromBranch
     ''' </summary>
     Private Objednavky As New SortedDictionary(Of String, OrderCombination)
 
+    Private ObjednavkaSelhala As Boolean = False
+
     Private Class OrderCombination
 
         Public Property IDObjednavkaDodavatel As Integer = -1
@@ -525,6 +527,7 @@ Public Class frmOrderFromBranch
 
         Try
 
+            ObjednavkaSelhala = False
             pnProgress.Visible = True
             btnObjednat.Enabled = False
             ' The grid and the button stay disabled while DoEvents runs, so a second click or an
@@ -572,6 +575,7 @@ Public Class frmOrderFromBranch
             Next
 
         Catch ex As Exception
+            ObjednavkaSelhala = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
             pnProgress.Visible = False
@@ -619,7 +623,7 @@ Public Class frmOrderFromBranch
             If nastupProdukt.QtySplitted > 0 Then
                 Dim Cena_Skladova As Double = Warehouse.SkladoveKarty.Karta.Cena_Skladova(nastupProdukt.IDSkladKarta)
                 Dim IDPolozkaDodavatel As Integer = Dodavatele.Objednavka.CreateItem(Produkty.Produkt.IDDodavatel(nastupProdukt.IDProdukt), IDObjednavkaDodavatel, Produkty.Produkt.IDSkupina(nastupProdukt.IDProdukt), nastupProdukt.IDSkladKarta, nastupProdukt.QtySplitted, IDPololozka, True)
-                Dim IDPolozkaOdberatel As Integer = Odberatele.Objednavka.CreateItem(IDObjednavkaOdberatel, IDProdukt, nastupProdukt.QtySplitted, 0, Cena_Skladova, Cena_Skladova, 0)
+                Dim IDPolozkaOdberatel As Integer = Odberatele.Objednavka.CreateItem(IDObjednavkaOdberatel, nastupProdukt.IDProdukt, nastupProdukt.QtySplitted, 0, Cena_Skladova, Cena_Skladova, 0)
                 ' The query in Nacist filters out items with Neobjednavat set, so the created
                 ' customer items are not offered here again.
                 Odberatele.Objednavka.Neobjednavat(IDPolozkaOdberatel) = True
@@ -638,7 +642,9 @@ Public Class frmOrderFromBranch
             ' Reloads so items now fully covered drop out of the list. Setting DialogResult closes
             ' the form when it is shown modally.
             Nacist()
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            If Not ObjednavkaSelhala Then
+                Me.DialogResult = Windows.Forms.DialogResult.OK
+            End If
         Else
             Ixleza.Controls.UI.MsgboxTranslated("Žádné položky k objednání.", MsgBoxStyle.Information, Nothing, "")
         End If
