@@ -67,7 +67,7 @@ Partial Public Class frmOrderManagerCustomers
             " 		OBJEDNAVKY_Polozky.CustomerInfo2 as	CustomerInfo2, " & _
             " 		OBJEDNAVKY_Polozky.CustomerInfo3 as	CustomerInfo3, " & _
             " 		Produkty.ID_Parent as				                IDSkupina,  " & _
-            " 		Produkty.ID as						                    IDDodavatel ,  " & _
+            " 		Produkty.ID_Dodavatel as						                    IDDodavatel ,  " & _
             " 		OBJEDNAVKY.ID_Kontakt as			            IDOdberatel, " & _
             " 		Skupiny.Kod_Zbozi as				                KodSkupiny, " & _
             " 		SKLAD_CIS_Nazvy.Nazev as			            NazevSkupiny, " & _
