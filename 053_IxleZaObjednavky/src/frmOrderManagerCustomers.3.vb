@@ -68,13 +68,13 @@ Partial Public Class frmOrderManagerCustomers
         For Each r As UltraGridRow In i.ChildBands(0).Rows
             ' Empty cells are skipped, so a row with nothing entered adds nothing to the total.
             If Not IsDBNull(r.Cells("MJObjednat").Value) Then
-                do_order += Val(r.Cells("MJObjednat").Value & "")
+                do_order += CDbl(r.Cells("MJObjednat").Value)
             End If
         Next
 
         For Each r As UltraGridRow In i.ChildBands(1).Rows
             If Not IsDBNull(r.Cells("MJObjednat").Value) Then
-                do_order += Val(r.Cells("MJObjednat").Value & "")
+                do_order += CDbl(r.Cells("MJObjednat").Value)
             End If
         Next
 
