@@ -21,7 +21,7 @@ Partial Public Class frmOrderManagerCustomers
     End Sub
     Private Sub grd_CellChange(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles grd.CellChange
 
-        If e.Cell.Column.Key = "MJObjednat" And e.Cell.Band.Index = 1 Then
+        If e.Cell.Column.Key = "MJObjednat" And (e.Cell.Band.Index = 1 Or e.Cell.Band.Index = 2) Then
 
 
             ' While IsWorking is set, quantity edits are not recalculated.
@@ -156,8 +156,9 @@ Partial Public Class frmOrderManagerCustomers
             If Not Me.IsDisposed Then Core.NETCore.UserInterface.UI.InsideProgressHide(Me)
         End If
 
-        bgtest.Dispose()
-
+    End Sub
+    Private Sub bgtest_ReleaseOnClose(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If bgtest IsNot Nothing Then bgtest.Dispose()
     End Sub
     ''' <summary>
     ''' Enables tools from the current selection. Row tools need a selected row, and product or
