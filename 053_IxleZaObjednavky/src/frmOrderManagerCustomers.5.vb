@@ -109,7 +109,7 @@ Partial Public Class frmOrderManagerCustomers
                     '2. dat na prvniho ktery je ze strediska
                     If MainRow.ChildBands(1).Rows.Count > 0 Then
                         With MainRow.ChildBands(1).Rows(0).Cells("MJObjednat")
-                            .Value += (cSysnum(MainRow.ChildBands(1).Rows(0).Cells("MJObjednat").Value & "") + (TotalAvailable - Allocated))
+                            .Value = (cSysnum(MainRow.ChildBands(1).Rows(0).Cells("MJObjednat").Value & "") + (TotalAvailable - Allocated))
                         End With
                     End If
                 ElseIf optPouzeDodavatele.Checked Then
@@ -174,11 +174,11 @@ Partial Public Class frmOrderManagerCustomers
                         Next
                     Next
 
-                    If (Remaining > Allocated) Then
+                    If (Remaining > 0) Then
                         For Each objRowDodavatel As UltraGridRow In MainRow.ChildBands(0).Rows
                             If Suppliers.Values.Count > 0 AndAlso objRowDodavatel.Cells("ID_Dodavatel").Value = Suppliers.Values(0) Then
 
-                                objRowDodavatel.Cells("MJObjednat").Value = Remaining - Allocated
+                                objRowDodavatel.Cells("MJObjednat").Value = cSysnum(objRowDodavatel.Cells("MJObjednat").Value & "") + Remaining
                                 Exit For
                             End If
                         Next
