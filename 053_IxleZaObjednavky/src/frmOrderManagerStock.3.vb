@@ -194,12 +194,12 @@ Partial Public Class frmOrderManagerStock
         For Each rs As UltraGridRow In i.ChildBands(0).Rows
             If Not IsDBNull(rs.Cells("MJObjednat").Value) Then
                 ' Val reads the leading number of the text, so non-numeric content counts as 0.
-                ObjednaneMJ += Val(rs.Cells("MJObjednat").Value & "")
+                ObjednaneMJ += Val(Convert.ToString(rs.Cells("MJObjednat").Value, System.Globalization.CultureInfo.InvariantCulture))
             End If
         Next
         For Each r As UltraGridRow In i.ChildBands(1).Rows
             If Not IsDBNull(r.Cells("MJObjednat").Value) Then
-                ObjednaneMJ += Val(r.Cells("MJObjednat").Value & "")
+                ObjednaneMJ += Val(Convert.ToString(r.Cells("MJObjednat").Value, System.Globalization.CultureInfo.InvariantCulture))
             End If
         Next
 
