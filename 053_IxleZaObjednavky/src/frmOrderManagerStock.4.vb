@@ -328,6 +328,7 @@ Partial Public Class frmOrderManagerStock
     Private Sub bgtest_AsyncOperationEnd() Handles bgtest.AsyncOperationEnd
         Me.IFormMainBar1.Enabled = True
         Me.UltraToolbarsManager1.Enabled = True
+        bgtest.Dispose()
     End Sub
 
     Private Sub bgtest_DataSetLoaded(ByVal ds As System.Data.DataSet) Handles bgtest.DataSetLoaded
@@ -368,7 +369,6 @@ Partial Public Class frmOrderManagerStock
                 Core.NETCore.UserInterface.UI.InsideProgressHide(Me)
             End If
         End If
-        bgtest.Dispose()
     End Sub
 
 #End Region
