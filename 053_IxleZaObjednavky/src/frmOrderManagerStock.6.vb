@@ -13,8 +13,8 @@ Partial Public Class frmOrderManagerStock
     Private UIProgressUseQuality As Boolean = False
 
     Private Sub NavrhnoutObjednavku(ByVal ZohlednitDostupost As Boolean, ByVal ObjednatCoZbyvaPokudNeniSkladem As Boolean)
-        NETCore.UserInterface.UI.TaskShow(Me, "Návrh objednávky", "Probíhá návrh objednávky...", "")
         If Loaded = False Then Exit Sub
+        NETCore.UserInterface.UI.TaskShow(Me, "Návrh objednávky", "Probíhá návrh objednávky...", "")
 
         lstFilterBrands.ViewSettingsDetails.ImageSize = Size.Empty
         Try
@@ -83,7 +83,7 @@ Partial Public Class frmOrderManagerStock
                     ' What the branches could not cover goes to the single cheapest visible
                     ' supplier with a price above 0. On equal prices the first row wins, because
                     ' the comparison is strict.
-                    If Not dblMJObjednat_I = dbSKL Then
+                    If dblMJObjednat_I > dbSKL Then
 
                         'Objednat po dodavateli
                         Dim lcena As Double = 99999999999
@@ -128,7 +128,7 @@ Partial Public Class frmOrderManagerStock
                         End If
 
                     Next
-                    If dblMJObjednat_I = dbSKL Then
+                    If dblMJObjednat_I <= dbSKL Then
                         GoTo PREJDI_NA_DALSI
                     End If
                     ' With all branches, the part not covered by branch stock is added to the
@@ -171,10 +171,10 @@ Partial Public Class frmOrderManagerStock
                                     If dblMJObjednat_I > dbSKL Then 'chci objednat 
                                         ' Appending an empty string lets a DBNull stock cell reach
                                         ' cSysnum as a string instead of failing the comparison.
-                                        If cSysnum(bonus.Cells("Skladem").Value & "") >= cnas Then 'na skladu pobocky je dost 
-                                            bonus.Cells("MJObjednat").Value = cnas
+                                        If cSysnum(bonus.Cells("Skladem").Value & "") >= cnas - dbSKL Then 'na skladu pobocky je dost 
+                                            bonus.Cells("MJObjednat").Value = cnas - dbSKL
                                             dbSKL = dblMJObjednat_I
-                                        ElseIf cSysnum(bonus.Cells("Skladem").Value & "") < cnas And cSysnum(bonus.Cells("Skladem").Value & "") > 0 Then
+                                        ElseIf cSysnum(bonus.Cells("Skladem").Value & "") < cnas - dbSKL And cSysnum(bonus.Cells("Skladem").Value & "") > 0 Then
                                             bonus.Cells("MJObjednat").Value = bonus.Cells("Skladem").Value
                                             dbSKL += bonus.Cells("Skladem").Value
                                         End If
