@@ -45,97 +45,100 @@ Public Class frmZamenaPolozky
             Dim cmd As New SqlClient.SqlCommand("SELECT * FROM OBJEDNAVKY_Polozky with (nolock) WHERE ID=@ID", Core.NETCore.Database.Connection)
             cmd.Parameters.AddWithValue("@ID", iIDPolozkaObjednavky)
             Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader()
+            Try
 
-            If dr.Read Then
-                Mnozstvi = Core.NETCore.Database.cSysnum(dr("Mnozstvi") & "")
+                If dr.Read Then
+                    Mnozstvi = Core.NETCore.Database.cSysnum(dr("Mnozstvi") & "")
 
-                NC = Core.NETCore.Ceny.Nakupni.Produktove.NakupniCena(dr("ID_Produkt"))
+                    NC = Core.NETCore.Ceny.Nakupni.Produktove.NakupniCena(dr("ID_Produkt"))
 
-                lblPredNC.Text = Format(NC, "# ### ##0.00")
-                lblPoNC.Text = Format(NC_Po, "# ### ##0.00")
+                    lblPredNC.Text = Format(NC, "# ### ##0.00")
+                    lblPoNC.Text = Format(NC_Po, "# ### ##0.00")
 
-                lblPuvodniPolozka.Text = Core.NETCore.Produkty.Produkt.KodSkupiny_ZkratkaDodavatele(dr("ID_Produkt"))
-                lblNovaPolozka.Text = Core.NETCore.Produkty.Produkt.KodSkupiny_ZkratkaDodavatele(iIDNovyProdukt)
+                    lblPuvodniPolozka.Text = Core.NETCore.Produkty.Produkt.KodSkupiny_ZkratkaDodavatele(dr("ID_Produkt"))
+                    lblNovaPolozka.Text = Core.NETCore.Produkty.Produkt.KodSkupiny_ZkratkaDodavatele(iIDNovyProdukt)
 
-                ' Only the outstanding quantity is compared: ordered minus delivered minus
-                ' cancelled. For example, 10 ordered, 3 delivered and 2 cancelled gives 5.
-                Dim PocetOk As Double = Core.NETCore.Database.cSysnum(dr("Mnozstvi") & "") - Core.NETCore.Database.cSysnum(dr("Mnozstvi_Dodano") & "") - Core.NETCore.Database.cSysnum(dr("Mnozstvi_Zruseno") & "")
+                    ' Only the outstanding quantity is compared: ordered minus delivered minus
+                    ' cancelled. For example, 10 ordered, 3 delivered and 2 cancelled gives 5.
+                    Dim PocetOk As Double = Core.NETCore.Database.cSysnum(dr("Mnozstvi") & "") - Core.NETCore.Database.cSysnum(dr("Mnozstvi_Dodano") & "") - Core.NETCore.Database.cSysnum(dr("Mnozstvi_Zruseno") & "")
 
-                lblPred_MJ.Text = Format(Core.NETCore.Database.cSysnum(dr("Cena_MJ") & "") * PocetOk, "# ### ##0.00")
-                lblPred_Sleva.Text = Format(Core.NETCore.Database.cSysnum(dr("Sleva_Procenta") & ""), "#0.00")
-                lblPred_PoSleve.Text = Format(Core.NETCore.Database.cSysnum(dr("Cena_MJ_PoSleve") & "") * PocetOk, "# ### ##0.00")
+                    lblPred_MJ.Text = Format(Core.NETCore.Database.cSysnum(dr("Cena_MJ") & "") * PocetOk, "# ### ##0.00")
+                    lblPred_Sleva.Text = Format(Core.NETCore.Database.cSysnum(dr("Sleva_Procenta") & ""), "#0.00")
+                    lblPred_PoSleve.Text = Format(Core.NETCore.Database.cSysnum(dr("Cena_MJ_PoSleve") & "") * PocetOk, "# ### ##0.00")
 
-                lblPo_MJ.Text = Format(Cena.CenaPultova * PocetOk, "# ### ##0.00")
-                lblPo_Sleva.Text = Format(Cena.RabatCelkem, "#0.00")
-                lblPo_PoSleve.Text = Format(Cena.CenaProdejni * PocetOk, "# ### ##0.00")
+                    lblPo_MJ.Text = Format(Cena.CenaPultova * PocetOk, "# ### ##0.00")
+                    lblPo_Sleva.Text = Format(Cena.RabatCelkem, "#0.00")
+                    lblPo_PoSleve.Text = Format(Cena.CenaProdejni * PocetOk, "# ### ##0.00")
 
-                Dim Rozdil_MJ As Double = Cena.CenaPultova * PocetOk - Core.NETCore.Database.cSysnum(dr("Cena_MJ") & "") * PocetOk
-                Dim Rozdil_MJ_po_slev As Double = Cena.CenaProdejni * PocetOk - Core.NETCore.Database.cSysnum(dr("Cena_MJ_PoSleve") & "") * PocetOk
+                    Dim Rozdil_MJ As Double = Cena.CenaPultova * PocetOk - Core.NETCore.Database.cSysnum(dr("Cena_MJ") & "") * PocetOk
+                    Dim Rozdil_MJ_po_slev As Double = Cena.CenaProdejni * PocetOk - Core.NETCore.Database.cSysnum(dr("Cena_MJ_PoSleve") & "") * PocetOk
 
-                ' Rounding to 4 places keeps tiny floating-point leftovers from counting as a
-                ' nonzero difference in the sign test below.
-                Rozdil_MJ_po_slev = Math.Round(Rozdil_MJ_po_slev, 4)
+                    ' Rounding to 4 places keeps tiny floating-point leftovers from counting as a
+                    ' nonzero difference in the sign test below.
+                    Rozdil_MJ_po_slev = Math.Round(Rozdil_MJ_po_slev, 4)
 
-                lblRozdil_PoSleve.Text = Format(Rozdil_MJ_po_slev, "# ### ##0.00")
+                    lblRozdil_PoSleve.Text = Format(Rozdil_MJ_po_slev, "# ### ##0.00")
 
-                ' When the original price is kept, the customer pays the same, so the difference
-                ' is forced to zero.
-                If OptAktualizovatCenu.Checked Then
-                    If Rozdil_MJ_po_slev < 0 Then
-                        lblRozdil_PoSleve.Appearance.ForeColor = Color.DarkSeaGreen
-                        lblRozdil_PoSleve.Text = lblRozdil_PoSleve.Text
-                    ElseIf Rozdil_MJ_po_slev > 0 Then
-                        ' A positive difference means the customer pays more, so it is shown red
-                        ' with a plus sign. The margin colours below run the other way.
-                        lblRozdil_PoSleve.Appearance.ForeColor = Color.Crimson
-                        lblRozdil_PoSleve.Text = "+ " & lblRozdil_PoSleve.Text
+                    ' When the original price is kept, the customer pays the same, so the difference
+                    ' is forced to zero.
+                    If OptAktualizovatCenu.Checked Then
+                        If Rozdil_MJ_po_slev < 0 Then
+                            lblRozdil_PoSleve.Appearance.ForeColor = Color.DarkSeaGreen
+                            lblRozdil_PoSleve.Text = lblRozdil_PoSleve.Text
+                        ElseIf Rozdil_MJ_po_slev > 0 Then
+                            ' A positive difference means the customer pays more, so it is shown red
+                            ' with a plus sign. The margin colours below run the other way.
+                            lblRozdil_PoSleve.Appearance.ForeColor = Color.Crimson
+                            lblRozdil_PoSleve.Text = "+ " & lblRozdil_PoSleve.Text
+                        Else
+                            lblRozdil_PoSleve.Appearance.ForeColor = Color.Black
+                        End If
                     Else
+                        lblRozdil_PoSleve.Text = Format(0.0, "# ### ##0.00")
                         lblRozdil_PoSleve.Appearance.ForeColor = Color.Black
                     End If
-                Else
-                    lblRozdil_PoSleve.Text = Format(0.0, "# ### ##0.00")
-                    lblRozdil_PoSleve.Appearance.ForeColor = Color.Black
+
+                    Dim Marze As Double = Core.NETCore.Database.cSysnum(dr("Cena_MJ_PoSleve") & "") * PocetOk - NC * PocetOk
+                    Dim Marze_Po As Double = 0
+
+                    ' After the swap, the purchase price always comes from the new product. The
+                    ' selling price is the old line price when kept, or the customer's current price
+                    ' when updated.
+                    If Not OptAktualizovatCenu.Checked Then
+                        Marze_Po = Core.NETCore.Database.cSysnum(dr("Cena_MJ_PoSleve") & "") * PocetOk - NC_Po * PocetOk
+                    Else
+                        Marze_Po = Cena.CenaProdejni * PocetOk - NC_Po * PocetOk
+                    End If
+
+                    lblPred_Marze.Text = Format(Marze, "# ### ##0.00")
+                    LblPo_Marze.Text = Format(Marze_Po, "# ### ##0.00")
+                    lblRozdil_Marze.Text = Format(Marze_Po - Marze, "# ### ##0.00")
+
+                    If Marze_Po - Marze > 0 Then
+                        lblRozdil_Marze.Appearance.ForeColor = Color.DarkSeaGreen
+                        lblRozdil_Marze.Text = "+ " & lblRozdil_Marze.Text
+                    ElseIf Marze_Po - Marze < 0 Then
+                        lblRozdil_Marze.Appearance.ForeColor = Color.Crimson
+                        lblRozdil_Marze.Text = lblRozdil_Marze.Text
+                    Else
+                        lblRozdil_Marze.Appearance.ForeColor = Color.Black
+                    End If
+
+                    ' A purchase price of zero is treated as unknown, so that margin and the margin
+                    ' difference show "?" instead of a figure.
+                    If NC = 0 Then lblPred_Marze.Text = "?"
+                    If NC_Po = 0 Then LblPo_Marze.Text = "?"
+
+                    If NC = 0 Or NC_Po = 0 Then
+                        lblRozdil_Marze.Appearance.ForeColor = Color.Black
+                        lblRozdil_Marze.Text = "?"
+                    End If
+
                 End If
 
-                Dim Marze As Double = Core.NETCore.Database.cSysnum(dr("Cena_MJ_PoSleve") & "") * PocetOk - NC * PocetOk
-                Dim Marze_Po As Double = 0
-
-                ' After the swap, the purchase price always comes from the new product. The
-                ' selling price is the old line price when kept, or the customer's current price
-                ' when updated.
-                If Not OptAktualizovatCenu.Checked Then
-                    Marze_Po = Core.NETCore.Database.cSysnum(dr("Cena_MJ_PoSleve") & "") * PocetOk - NC_Po * PocetOk
-                Else
-                    Marze_Po = Cena.CenaProdejni * PocetOk - NC_Po * PocetOk
-                End If
-
-                lblPred_Marze.Text = Format(Marze, "# ### ##0.00")
-                LblPo_Marze.Text = Format(Marze_Po, "# ### ##0.00")
-                lblRozdil_Marze.Text = Format(Marze_Po - Marze, "# ### ##0.00")
-
-                If Marze_Po - Marze > 0 Then
-                    lblRozdil_Marze.Appearance.ForeColor = Color.DarkSeaGreen
-                    lblRozdil_Marze.Text = "+ " & lblRozdil_Marze.Text
-                ElseIf Marze_Po - Marze < 0 Then
-                    lblRozdil_Marze.Appearance.ForeColor = Color.Crimson
-                    lblRozdil_Marze.Text = lblRozdil_Marze.Text
-                Else
-                    lblRozdil_Marze.Appearance.ForeColor = Color.Black
-                End If
-
-                ' A purchase price of zero is treated as unknown, so that margin and the margin
-                ' difference show "?" instead of a figure.
-                If NC = 0 Then lblPred_Marze.Text = "?"
-                If NC_Po = 0 Then LblPo_Marze.Text = "?"
-
-                If NC = 0 Or NC_Po = 0 Then
-                    lblRozdil_Marze.Appearance.ForeColor = Color.Black
-                    lblRozdil_Marze.Text = "?"
-                End If
-
-            End If
-
-            Core.NETCore.Database.Close(dr, cmd)
+            Finally
+                Core.NETCore.Database.Close(dr, cmd)
+            End Try
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
@@ -184,6 +187,7 @@ Public Class frmZamenaPolozky
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
+            Me.DialogResult = Windows.Forms.DialogResult.None
         End Try
     End Sub
 
@@ -205,6 +209,7 @@ Public Class frmZamenaPolozky
     Private Sub frmZamenaPolozky_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             Ulozit()
+            If Me.DialogResult <> Windows.Forms.DialogResult.OK Then e.Cancel = True
         End If
     End Sub
 
