@@ -42,6 +42,7 @@ Public Class frmZmenaKurzu
                 ' Appending "" turns a DBNull rate into an empty string before conversion.
                 ' Rounding to 4 places matches the editor's "#0.0000" format.
                 iKurz = Math.Round(cSysnum(dtr("Kurz") & ""), 4)
+                iIDMena = CInt(Val(dtr("ID_Mena") & ""))
                 lblKurzPuvodni.Text = Format(iKurz, "#0.0000")
                 nm_Kurz2.Value = Math.Round(cSysnum(dtr("Kurz") & ""), 4)
                 lblMenaPuvodni.Text = Currency.Currency(CInt(Val(dtr("ID_MenaCizi") & ""))).Zkratka
