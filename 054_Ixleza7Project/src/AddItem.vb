@@ -34,6 +34,8 @@ Public Class AddItem
 
     Dim CommentAdded As Boolean = False
 
+    Dim iSaveFailed As Boolean = False
+
     Public Sub New(ByVal ID As Integer, ByVal IDRecurrency As Integer, ByVal NewMode As Boolean)
         ' Toto volání je vyžadováno návrhářem.
 
@@ -71,6 +73,11 @@ Public Class AddItem
         If Me.DialogResult = DialogResult.OK Then
             If ValidateForm() Then
                 SaveForm()
+
+                If iSaveFailed Then
+                    e.Cancel = True
+                    Return
+                End If
 
                 'Vyvolani udalosti na zmenu vazby
                 ProjectCore.ProjectEventsHandler.Raise_OnTaskChange(ID)
@@ -197,9 +204,9 @@ Public Class AddItem
                 dr.Close()
                 ' Nastavit poznámku o bodu záznamu o opakování
                 lblRecurrenceInfo.Visible = True
-                ' The count adds one to the number of recurrence rows, while the index counts the
-                ' rows with a lower ID plus one. With three rows and the second one open, the
-                ' label reads "2 z 4".
+                ' The count is the number of recurrence rows, while the index counts the rows
+                ' with a lower ID plus one. With three rows and the second one open, the label
+                ' reads "2 z 3".
                 lblRecurrenceInfo.Text = "Platí pouze pro toto opakování (" & RecurrenceIndexOfCurrent() & " z " & RecurrenceCount() & ")"
 
             Else
@@ -243,6 +250,7 @@ Public Class AddItem
     Sub SaveForm()
         Dim cm As New SqlClient.SqlCommand
 
+        iSaveFailed = False
         Try
             ' Save task items
             CtlTaskProductItems1.Save()
@@ -314,6 +322,7 @@ Public Class AddItem
             CtlAttachedUsers1.Ulozit()
 
         Catch ex As Exception
+            iSaveFailed = True
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation)
 
         Finally
@@ -470,7 +479,7 @@ Public Class AddItem
             cm.CommandText = "SELECT Count(ID) FROM PROJECT_Items_Recurrence WHERE IDProjectItem=" & ID
             cm.Connection = Database.Connection
 
-            RecurrenceCount = Val(cm.ExecuteScalar & "") + 1
+            RecurrenceCount = Val(cm.ExecuteScalar & "")
 
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation)
