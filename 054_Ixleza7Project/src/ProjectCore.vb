@@ -137,7 +137,7 @@ Public Class ProjectCore
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation)
 
         Finally
-            Core.NETCore.Database.Close(comm)
+            Core.NETCore.Database.Close(myReader, comm)
         End Try
 
         Return Col
@@ -205,7 +205,8 @@ Public Class ProjectCore
 
             Try
                 comm.CommandText = "DELETE PROJECT_Items WHERE ID=" & ID & _
-                                    " DELETE PROJECT_Items_Recurrence WHERE IDProjectItem=" & ID & " "
+                                    " DELETE PROJECT_Items_Recurrence WHERE IDProjectItem=" & ID & _
+                                    " DELETE PROJECT_Items_Products WHERE IDTask=" & ID & " "
 
                 comm.Connection = Core.NETCore.Database.Connection
                 comm.ExecuteNonQuery()
@@ -252,10 +253,10 @@ Public Class ProjectCore
 
                 comm.Connection = Core.NETCore.Database.Connection
                 comm.ExecuteNonQuery()
-
+                Return True
             Catch ex As Exception
                 MsgBox(ex.ToString, MsgBoxStyle.Exclamation)
-
+                Return False
             Finally
                 Core.NETCore.Database.Close(comm)
             End Try
