@@ -158,9 +158,9 @@ Public Class ctlTaskList
         ' day count from now to PlanedDate_Finish, so it is negative once the date has passed
         ' (three days late gives -3) and NULL when there is no planned finish. The Cell* columns
         ' are empty text, and InitializeRow gives them their images. The PinRows join is limited
-        ' to the current user, so Pinned is per user. The recurrence join takes only occurrences
-        ' due by now, and only finished ones when the view type is Finished; IDRecurrence is -1
-        ' when none match.
+        ' to the current user, so Pinned is per user. The recurrence join takes the earliest
+        ' occurrence due by now, only among finished ones when the view type is Finished;
+        ' IDRecurrence is -1 when none match.
         QryLevel1 = "SELECT				" & vbCr & _
                 "					Items.ID, 						" & vbCr & _
                 "					Items.IDPartner, 						" & vbCr & _
@@ -206,7 +206,7 @@ Public Class ctlTaskList
                 "					LEFT JOIN " & vbCr & _
                 "					PROJECT_Items_PinRows PinRows ON PinRows.IDItem=Items.ID AND PinRows.IDUser=" & CurrentConnection.mdCurrent.User.ID & " " & vbCr & _
                 "                       LEFT JOIN " & vbCr & _
-                "                       PROJECT_Items_Recurrence ON PROJECT_Items_Recurrence.IDProjectItem=Items.ID AND PROJECT_Items_Recurrence.RecurDate <=  GetDate() AND isnull(PROJECT_Items_Recurrence.TaskFinished,0) = " & IIf(iViewType = ListTermViewType.Finished, "1", "0") & " " & vbCr & _
+                "                       PROJECT_Items_Recurrence ON PROJECT_Items_Recurrence.ID=(SELECT TOP 1 R.ID FROM PROJECT_Items_Recurrence R WHERE R.IDProjectItem=Items.ID AND R.RecurDate <=  GetDate() AND isnull(R.TaskFinished,0) = " & IIf(iViewType = ListTermViewType.Finished, "1", "0") & " ORDER BY R.RecurDate, R.ID) " & vbCr & _
                 "                       Left Join " & vbCr & _
                 "                       Project " & vbCr & _
                 "                       ON PROJECT.ID=Items.IDProject " & vbCr & _
