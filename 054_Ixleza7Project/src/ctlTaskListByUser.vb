@@ -804,14 +804,18 @@ Public Class ctlTaskListByUser
     End Sub
 
     ''' <summary>
-    ''' WithEvents keeps this control subscribed to the shared handler after it is disposed, so a
-    ''' task change can still arrive; this check stops a reload on a disposed control. Any task
-    ''' change reloads the whole grid, whatever TaskID is.
+    ''' The subscription to the shared handler is dropped when the control is disposed; this check
+    ''' stops a reload on a disposed control. Any task change reloads the whole grid, whatever
+    ''' TaskID is.
     ''' </summary>
     Private Sub Eh_OnTaskChange(ByVal TaskID As Integer) Handles Eh.OnTaskChange
         If IsDisposed Then Exit Sub
 
         LoadFormInternal()
+    End Sub
+
+    Private Sub ctlTaskListByUser_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Eh = Nothing
     End Sub
 
 
