@@ -107,7 +107,10 @@ Public Class ctlTaskPreviewState
             DrawRect.Offset(0, 1)
 
             ' draw background for progress bar
-            Dim width_text As Integer = TextRenderer.MeasureText("Hotovo", Font).Width
+            Dim width_text As Integer
+            Using f As New Font(TextRenderer.DefaultFont.Name, 12, FontStyle)
+                width_text = TextRenderer.MeasureText("Hotovo", f).Width
+            End Using
             DrawRect = New Rectangle(HeaderRect.X + width_text, HeaderRect.Y, HeaderRect.Width - width_text, HeaderRect.Height)
 
             ' proccess
