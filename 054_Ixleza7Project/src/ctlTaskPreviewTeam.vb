@@ -153,9 +153,9 @@ Public Class ctlTaskPreviewTeam
             e.Graphics.FillRectangle(b, HeaderRect)
         End Using
 
-        ' The two text columns split the width left after two 30 px allowances. For example, a
-        ' width of 400 gives (400 - 60) / 2 = 170 px each.
-        Dim widthCol As Integer = CInt((Me.Width - 30 - 30) / 2)
+        ' The two text columns split the width left after the 30 px hours and 50 px status columns.
+        ' For example, a width of 400 gives (400 - 80) / 2 = 160 px each.
+        Dim widthCol As Integer = CInt((Me.Width - 30 - 50) / 2)
         RowRect = New Rectangle(HeaderRect.X, HeaderRect.Y, widthCol, HeaderRect.Height)
         TextFormat = TextFormatFlags.VerticalCenter
         ' Column captions are one point smaller than the control font and drawn in grey.
