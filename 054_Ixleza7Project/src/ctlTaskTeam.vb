@@ -67,10 +67,13 @@ Public Class ctlTaskTeam
     ''' </summary>
     Public Sub Ulozit()
         Dim cmd As New SqlCommand
+        Dim tran As SqlTransaction = Nothing
         cmd.Connection = Database.Connection
         Try
             ' Saving replaces the whole team. All rows for the task are deleted and only the
             ' checked rows are inserted again, so an unchecked user needs no separate delete.
+            tran = cmd.Connection.BeginTransaction()
+            cmd.Transaction = tran
             cmd.CommandText = "DELETE PROJECT_Items_Team WHERE IDTaskItem=" & iIDTaskItem
             cmd.ExecuteNonQuery()
 
@@ -99,8 +102,10 @@ Public Class ctlTaskTeam
                     cmd.ExecuteNonQuery()
                 End If
             Next
+            tran.Commit()
 
         Catch ex As Exception
+            If tran IsNot Nothing Then tran.Rollback()
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             ' The command is closed whether or not a statement failed.
