@@ -251,48 +251,48 @@ Public Class ctlTodayEvents
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
                                    & " DATEADD(minute ,datepart(minute,GetDate()) * -1, " _
-                                          & "GetDate()))))" _
+                                          & "DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))" _
                           & " AND @Datum < " _
-                           & "DateAdd(DAY,1, DATEADD(DAY ,1, " _
+                           & "DateAdd(DAY,1, DATEADD(DAY ,0, " _
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
-                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, GetDate()))))) " _
+                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))) " _
                           & "THEN 'Dnes'" _
               & " WHEN @Datum >= " _
-                          & "DateAdd(DAY,1, DATEADD(DAY ,1, " _
+                          & "DateAdd(DAY,1, DATEADD(DAY ,0, " _
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
-                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, GetDate()))))) " _
+                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))) " _
                       & "AND @Datum < " _
-                           & "DateAdd(DAY,7, DATEADD(DAY ,1, " _
+                           & "DateAdd(DAY,7, DATEADD(DAY ,0, " _
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
-                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, GetDate()))))) " _
+                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))) " _
                           & "THEN 'Dalších 7 dní'" _
               & " WHEN @Datum >= " _
-                          & "DateAdd(DAY,7, DATEADD(DAY ,1, " _
+                          & "DateAdd(DAY,7, DATEADD(DAY ,0, " _
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
-                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, GetDate()))))) " _
+                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))) " _
                       & "AND @Datum < " _
-                           & "DateAdd(DAY,35, DATEADD(DAY ,1, " _
+                           & "DateAdd(DAY,35, DATEADD(DAY ,0, " _
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
-                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, GetDate()))))) " _
+                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))) " _
                           & "THEN 'Dalších 30 dní'" _
               & " WHEN @Datum >= " _
                       & "DATEADD(DAY ,35, " _
                          & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                             & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
                                & " DATEADD(minute ,datepart(minute,GetDate()) * -1, " _
-                                      & "GetDate())))) " _
+                                      & "DATEADD(second ,datepart(second,GetDate()) * -1, GetDate()))))) " _
                       & "THEN 'Déle než měsíc' " _
              & " WHEN @Datum < " _
                         & "DATEADD(DAY ,0, " _
                            & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                               & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
                                  & " DATEADD(minute ,datepart(minute,GetDate()) * -1, " _
-                                        & "GetDate())))) " _
+                                        & "DATEADD(second ,datepart(second,GetDate()) * -1, GetDate()))))) " _
                       & "THEN 'V minulosti' " _
               & " ELSE 'Ostatní'" _
               & " END ", _
@@ -312,48 +312,48 @@ Public Class ctlTodayEvents
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
                                    & " DATEADD(minute ,datepart(minute,GetDate()) * -1, " _
-                                          & "GetDate()))))" _
+                                          & "DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))" _
                           & " AND @Datum < " _
-                           & "DateAdd(DAY,1, DATEADD(DAY ,1, " _
+                           & "DateAdd(DAY,1, DATEADD(DAY ,0, " _
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
-                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, GetDate()))))) " _
+                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))) " _
                           & "THEN 1 " _
               & " WHEN @Datum >= " _
-                          & "DateAdd(DAY,1, DATEADD(DAY ,1, " _
+                          & "DateAdd(DAY,1, DATEADD(DAY ,0, " _
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
-                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, GetDate()))))) " _
+                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))) " _
                       & "AND @Datum < " _
-                           & "DateAdd(DAY,7, DATEADD(DAY ,1, " _
+                           & "DateAdd(DAY,7, DATEADD(DAY ,0, " _
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
-                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, GetDate()))))) " _
+                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))) " _
                           & "THEN 2" _
               & " WHEN @Datum >= " _
-                          & "DateAdd(DAY,7, DATEADD(DAY ,1, " _
+                          & "DateAdd(DAY,7, DATEADD(DAY ,0, " _
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
-                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, GetDate()))))) " _
+                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))) " _
                       & "AND @Datum < " _
-                           & "DateAdd(DAY,35, DATEADD(DAY ,1, " _
+                           & "DateAdd(DAY,35, DATEADD(DAY ,0, " _
                              & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                                 & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
-                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, GetDate()))))) " _
+                                   & " DATEADD(minute ,datepart(minute,GetDate()) * -1, DATEADD(second ,datepart(second,GetDate()) * -1, GetDate())))))) " _
                           & "THEN 3" _
               & " WHEN @Datum >= " _
                       & "DATEADD(DAY ,35, " _
                          & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                             & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
                                & " DATEADD(minute ,datepart(minute,GetDate()) * -1, " _
-                                      & "GetDate())))) " _
+                                      & "DATEADD(second ,datepart(second,GetDate()) * -1, GetDate()))))) " _
                       & "THEN 4 " _
              & " WHEN @Datum < " _
                         & "DATEADD(DAY ,0, " _
                            & "DATEADD(MILLISECOND ,datepart(MILLISECOND,GETDATE()) * -1, " _
                               & "DATEADD( hour ,datepart(hour,GETDATE()) * -1, " _
                                  & " DATEADD(minute ,datepart(minute,GetDate()) * -1, " _
-                                        & "GetDate())))) " _
+                                        & "DATEADD(second ,datepart(second,GetDate()) * -1, GetDate()))))) " _
                       & "THEN 0 " _
               & " ELSE -1" _
               & " END ", _
