@@ -124,8 +124,9 @@ Public Class frmAddEvent
       cmd.Connection = Core.NETCore.Database.Connection
       cmd.ExecuteNonQuery()
     Catch ex As Exception
-      ' Errors are shown and not rethrown, so the form's closing continues after this returns.
+      ' Errors are shown and not rethrown. DialogResult is reset so the form's closing is cancelled.
       MsgBox(ex.ToString, MsgBoxStyle.Exclamation)
+      Me.DialogResult = DialogResult.None
     Finally
       Core.NETCore.Database.Close(cmd)
     End Try
@@ -214,7 +215,11 @@ Public Class frmAddEvent
     If Me.DialogResult = DialogResult.OK Then
       If ValidateForm() Then
         Ulozit()
-        ProjectCore.ProjectEventsHandler.Raise_OnEventChange(iID)
+        If Me.DialogResult = DialogResult.OK Then
+          ProjectCore.ProjectEventsHandler.Raise_OnEventChange(iID)
+        Else
+          e.Cancel = True
+        End If
       Else
         e.Cancel = True
       End If
@@ -300,7 +305,10 @@ Public Class frmAddEvent
   Private Sub btnGetCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetCustomer.Click
     Dim id As Integer = Core.NETCore.Partneri.Partner.GetNew.List()
     ' A result of 0 or less leaves the current partner unchanged.
-    If id > 0 Then iIDPartner = id
+    If id > 0 Then
+      iIDPartner = id
+      OnChange()
+    End If
   End Sub
 
 End Class
