@@ -12,6 +12,8 @@ Public Class frmAddProductItem
     Private iIDMena As Integer = -1
     Private iIDMenaCizi As Integer = -1
     Dim iLoaded As Boolean = False
+    Dim bLoadFailed As Boolean = False
+    Dim bSaveFailed As Boolean = False
 
 #Region " Windows Form Designer generated code "
 
@@ -69,6 +71,7 @@ Public Class frmAddProductItem
             objReader.Close()
 
         Catch ex As Exception
+            bLoadFailed = True
             ErrorHandler.HandleErr(ex, _
                            System.Reflection.MethodBase.GetCurrentMethod())
         Finally
@@ -77,6 +80,7 @@ Public Class frmAddProductItem
     End Sub
 
     Private Sub OnSaveForm()
+        bSaveFailed = False
         Dim objCommand As _
            New SqlClient.SqlCommand
 
@@ -84,7 +88,7 @@ Public Class frmAddProductItem
         Try
 
             ' The price is saved before the item row is updated. Exceptions from either step go to
-            ' ErrorHandler and are not rethrown, so the form still closes.
+            ' ErrorHandler and are not rethrown; the failure is recorded so the form stays open.
             CtlProductItemPrice1.Ulozit(ID, False, 0)
 
             objCommand.CommandText = "UPDATE" & vbTab & vbTab & _
@@ -102,6 +106,7 @@ Public Class frmAddProductItem
             objCommand.ExecuteNonQuery()
 
         Catch ex As Exception
+            bSaveFailed = True
             ErrorHandler.HandleErr(ex, _
         System.Reflection.MethodBase.GetCurrentMethod())
         Finally
@@ -114,6 +119,7 @@ Public Class frmAddProductItem
             ' Cancelling FormClosing keeps the dialog open with the user's input when validation
             ' fails.
             If ValidateForm() Then OnSaveForm() Else e.Cancel = True
+            If bSaveFailed Then e.Cancel = True
         ElseIf OpenMode = Ixleza.Controls.Enums.OpenModeList.Insert_New_Row AndAlso Me.DialogResult = Windows.Forms.DialogResult.Cancel Then
             ' The row already exists for a new item, so cancelling must delete it to avoid leaving
             ' an empty item in the task.
@@ -122,6 +128,7 @@ Public Class frmAddProductItem
     End Sub
 
     Private Function ValidateForm() As Boolean
+        If bLoadFailed Then Return False
         If Synaptic_Vydej_Sluzba1.IDSluzba > 0 Then
 
             Return True
