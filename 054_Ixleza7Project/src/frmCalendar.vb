@@ -69,8 +69,9 @@ Public Class frmCalendar
             ' Each row's ID joins the database key and a type suffix: "_1" for a PROJECT_Events
             ' row, "_2" for a task from PROJECT_Items, so 42 becomes "42_1" or "42_2". Every
             ' handler below reads the type back from this suffix and the key back with Val, which
-            ' stops at the underscore. Tasks load as all-day items, and any planned start already
-            ' past is moved to the current time, so overdue tasks show on today.
+            ' stops at the underscore. Tasks load as all-day items at their event date, or their
+            ' planned start when none is set; a date already past is moved to the current time,
+            ' so overdue tasks show on today.
             da = New SqlDataAdapter("SELECT	        convert(nvarchar(8),ID) + '_1' as ID," & _
                                     "                1 as IDTyp ," & _
                                     "                '' as StateImage," & _
@@ -92,8 +93,8 @@ Public Class frmCalendar
                                     "                '' as StateImage," & _
                                     "                " & GetFriendlyDate("EventDate") & " as FriendlyDate," & _
                                     "                " & GetFriendlyDateIndex("EventDate") & " as FriendlyDateIndex," & _
-                                    "                CASE WHEN Items.PlanedDate_Start < GetDate() THEN GetDate() ELSE Items.PlanedDate_Start END as DateStart," & _
-                                    "                CASE WHEN Items.PlanedDate_Start < GetDate() THEN GetDate() ELSE Items.PlanedDate_Start END as DateFinish," & _
+                                    "                CASE WHEN isnull(Items.EventDate, Items.PlanedDate_Start) < GetDate() THEN GetDate() ELSE isnull(Items.EventDate, Items.PlanedDate_Start) END as DateStart," & _
+                                    "                CASE WHEN isnull(Items.EventDate, Items.PlanedDate_Start) < GetDate() THEN GetDate() ELSE isnull(Items.EventDate, Items.PlanedDate_Start) END as DateFinish," & _
                                     "                '' as GroupName," & _
                                     "                Items.TaskName as EventName," & _
                                     "                Items.Description as EventDesc," & _
@@ -128,9 +129,9 @@ Public Class frmCalendar
 
     Private Sub frmEvents_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         
-        ' Loading resets the project to -1 and loads again, after the constructor has already
+        ' Loading keeps the stored project and loads again, after the constructor has already
         ' loaded once.
-        InitForm(-1)
+        InitForm()
 
 
     End Sub
@@ -401,7 +402,7 @@ Public Class frmCalendar
     Private WithEvents Eh As ProjectEventHandlerClass = ProjectCore.ProjectEventsHandler
 
     ''' <summary>
-    ''' The handler is shared and can fire after this form is closed, so a disposed form must not
+    ''' The handler is shared; the form leaves it when disposed, and a disposed form must not
     ''' reload.
     ''' </summary>
     Private Sub Eh_OnEventChange(ByVal EventID As Integer) Handles Eh.OnEventChange
@@ -414,6 +415,10 @@ Public Class frmCalendar
         If Not Me.IsDisposed Then
             InitForm()
         End If
+    End Sub
+
+    Private Sub frmCalendar_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Eh = Nothing
     End Sub
     Private iIDProject As Integer = -1
     Private DS As New DataSet
