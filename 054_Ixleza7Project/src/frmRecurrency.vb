@@ -6,6 +6,7 @@ Public Class frmRecurrency
     Private iLoaded As Boolean = False
     Private iChanged As Boolean = False
     Private iHasItems As Boolean = False
+    Private iSaveFailed As Boolean = False
 
     ''' <summary>
     ''' IDProjectItem selects the PROJECT_Items row. DateBegin is the first occurrence for monthly
@@ -291,6 +292,7 @@ Public Class frmRecurrency
             End If
 
         Catch ex As Exception
+            iSaveFailed = True
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation)
         Finally
             ' Uklid
@@ -349,6 +351,7 @@ Public Class frmRecurrency
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception
+            iSaveFailed = True
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation)
         Finally
             ' Uklid
@@ -422,7 +425,9 @@ Public Class frmRecurrency
         ' with its values.
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
+                iSaveFailed = False
                 SaveForm()
+                If iSaveFailed Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
