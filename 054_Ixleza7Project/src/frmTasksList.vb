@@ -162,6 +162,7 @@ Public Class frmTasksList
 
 
     Private Sub tbItems_SelectedTabChanged_1(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles tbItems.SelectedTabChanged
+        ShowPreview()
     End Sub
 
     Private Sub CtlTaskListByUser1_Load(sender As System.Object, e As System.EventArgs)
