@@ -167,35 +167,41 @@ Public Class TecDocSearchEngine
         AssignTrgResponse = TecDoc.getAssignedArticlesByIds2(AssignTrgRequest)
         Dim i2 As Integer = 0
 
-        For Each TrgRecord In AssignTrgResponse.data.array
-            Dim TecDocItemDetail As New WebCatalogItemDetail
+        If AssignTrgResponse.data IsNot Nothing AndAlso AssignTrgResponse.data.array IsNot Nothing Then
+            For Each TrgRecord In AssignTrgResponse.data.array
+                Dim TecDocItemDetail As New WebCatalogItemDetail
 
-            If TrgRecord.assignedArticle.hasPartList Then TecDocItemDetail.TecDocHasPartList = True
-            If TrgRecord.assignedArticle.hasCsGraphics Then TecDocItemDetail.TecDocHasCsGraphics = True
+                If TrgRecord.assignedArticle.hasPartList Then TecDocItemDetail.TecDocHasPartList = True
+                If TrgRecord.assignedArticle.hasCsGraphics Then TecDocItemDetail.TecDocHasCsGraphics = True
 
-            'Attributes
-            For Each AttributsRecord As Core.TecDocProxy.AssignedArticleAttributsRecord In TrgRecord.articleAttributes.array
-                TecDocItemDetail.Add(AttributsRecord.attrName.ToString, AttributsRecord.attrValue, AttributsRecord.attrUnit, InterfaceDefinition.RALMETEC.WebCatalogItem.WebCatalogItemSourceType.TecDoc)
-                If AttributsRecord.attrId = 100 Then TecDocItemDetail.AdditionalInfo = AttributsRecord.attrValue.ToString
-            Next
-
-            'Documents
-            For Each DocRecord As ArticleDocumentsRecord In TrgRecord.articleDocuments.array
-                ' The first document of type 5 or 1 becomes the image. Later ones are ignored.
-                If DocRecord.docTypeId = 5 Or DocRecord.docTypeId = 1 Then
-                    TecDocItemDetail.TecDocImageDocumentID = DocRecord.docId
-                    Exit For
+                'Attributes
+                If TrgRecord.articleAttributes IsNot Nothing AndAlso TrgRecord.articleAttributes.array IsNot Nothing Then
+                    For Each AttributsRecord As Core.TecDocProxy.AssignedArticleAttributsRecord In TrgRecord.articleAttributes.array
+                        TecDocItemDetail.Add(AttributsRecord.attrName.ToString, AttributsRecord.attrValue, AttributsRecord.attrUnit, InterfaceDefinition.RALMETEC.WebCatalogItem.WebCatalogItemSourceType.TecDoc)
+                        If AttributsRecord.attrId = 100 Then TecDocItemDetail.AdditionalInfo = AttributsRecord.attrValue.ToString
+                    Next
                 End If
-            Next
 
-            ' The same detail object is assigned to every item with this ArticleID. A missing
-            ' articleId becomes -1 and matches items whose ArticleID is -1.
-            For FindItemsIndex As Integer = 1 To Result.Count
-                If Result.Item(FindItemsIndex).TecDocItem.ArticleID = TrgRecord.assignedArticle.articleId.GetValueOrDefault(-1) Then
-                    Result.Item(FindItemsIndex).TechnicalInformations = TecDocItemDetail
+                'Documents
+                If TrgRecord.articleDocuments IsNot Nothing AndAlso TrgRecord.articleDocuments.array IsNot Nothing Then
+                    For Each DocRecord As ArticleDocumentsRecord In TrgRecord.articleDocuments.array
+                        ' The first document of type 5 or 1 becomes the image. Later ones are ignored.
+                        If DocRecord.docTypeId = 5 Or DocRecord.docTypeId = 1 Then
+                            TecDocItemDetail.TecDocImageDocumentID = DocRecord.docId
+                            Exit For
+                        End If
+                    Next
                 End If
+
+                ' The same detail object is assigned to every item with this ArticleID. A missing
+                ' articleId becomes -1 and matches items whose ArticleID is -1.
+                For FindItemsIndex As Integer = 1 To Result.Count
+                    If Result.Item(FindItemsIndex).TecDocItem.ArticleID = TrgRecord.assignedArticle.articleId.GetValueOrDefault(-1) Then
+                        Result.Item(FindItemsIndex).TechnicalInformations = TecDocItemDetail
+                    End If
+                Next
             Next
-        Next
+        End If
 
         Result.ResultTimeTecDocAdditional = Now.Ticks - StartTime.Ticks
         Return Result
@@ -293,10 +299,11 @@ Public Class TecDocSearchEngine
     End Function
 
     ''' <summary>
-    ''' articleList must hold at least one article, because Articles(0) is read before the Try.
+    ''' An articleList without articles returns an empty result.
     ''' </summary>
     Public Shared Function TecDocArticleListToTecDocResult(ByVal manuID As Integer, ByVal modelID As Integer, ByVal engineID As Integer, ByVal articleList As InterfaceDefinition.RALMETEC.TecDocArticleSelectorListNewGrouped) As InterfaceDefinition.RALMETEC.TecDocResult
         Dim Result As New InterfaceDefinition.RALMETEC.TecDocResult
+        If articleList.Articles.Count = 0 Then Return Result
         Result.GenericArticleID = articleList.Articles(0).ArticleID
 
         Try
@@ -383,7 +390,8 @@ Public Class TecDocSearchEngine
         End Try
 
         Dim CituyResult As New TecDocResult
-        ' Articles(0) is read outside the Try, so at least one article is required here.
+        ' Without any article, an empty result is returned.
+        If TecDocItem.Articles.Count = 0 Then Return CituyResult
         CituyResult.GenericArticleID = TecDocItem.Articles(0).ArticleID
 
         Try
@@ -436,8 +444,8 @@ Public Class TecDocSearchEngine
             Dim idsLongListEntity As New LongList
             Dim brandnosLongListEntity2 As New LongList
 
-            Dim brandnosLong(1) As Long
-            Dim idsLong(1) As Long
+            Dim brandnosLong(0) As Long
+            Dim idsLong(0) As Long
 
             brandnosLong(0) = BrandID
             idsLong(0) = GenericArticleID
@@ -836,7 +844,11 @@ Public Class TecDocSearchEngine
             TempTable = TempTable & "   isnull(Karty_" & StockItem.ID & ".MJ_FIFO,0.0) as MJ_FIFO_" & StockItem.ID & ","
         Next
 
-        TempTable = TempTable & vbTab & vbTab & vbTab & "isnull(SkladDodavatele.MJ_Skladem,0.0) as MJ_Skladem_Dodavatel , "
+        If StockSetting.ViewDistributionStock = True Then
+            TempTable = TempTable & vbTab & vbTab & vbTab & "isnull(SkladDodavatele.MJ_Skladem,0.0) as MJ_Skladem_Dodavatel , "
+        Else
+            TempTable = TempTable & vbTab & vbTab & vbTab & "0.0 as MJ_Skladem_Dodavatel , "
+        End If
 
         TempTable = TempTable & "            SYSTEM_Kontakty.JeDodavatel_SkrytKdyzNeni_Eshop as SkrytPokudNeniSkladem , "
         TempTable = TempTable & "            CASE WHEN isnull(Produkty.Eshop_IndivDod,0)= 0 THEN SYSTEM_Kontakty.JeDodavatel_ZkratkaEshop ELSE Produkty.Eshop_IndivDodText END as ZkratkaDodavatele, "
