@@ -62,7 +62,7 @@ Partial Public Class Translator
         For Each tttab As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup In CType(ultraexplorerbar, Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar).Groups
             If tttab.Settings.Tag IsNot Nothing Then
                 If tttab.Settings.Tag.Contains("<LS:") Then 'If the tag contains <LS: then use the localised string as the text for the control
-                    tttab.Text = Translator.LocalizedStringByKey(tttab.Tag)
+                    tttab.Text = Translator.LocalizedStringByKey(tttab.Settings.Tag)
                 End If
             End If
         Next
