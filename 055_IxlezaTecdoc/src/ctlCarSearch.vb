@@ -124,7 +124,7 @@ Public Class ctlCarSearch
     Private Sub Me_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         If DesignMode Then Exit Sub
         BGSearch.Dispose()
-        frmPopUp.Dispose()
+        If frmPopUp IsNot Nothing Then frmPopUp.Dispose()
     End Sub
 
     Private Sub txtSearchCar_EditorButtonClick(sender As System.Object, e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles txtSearchCar.EditorButtonClick
@@ -250,10 +250,11 @@ Public Class ctlCarSearch
     ''' </summary>
     Private Sub BGSearch_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BGSearch.DoWork
 SearchStart:
+        e.Result = SearchText
         Try
             Dim flagHideRowByModifikatory As Boolean = False
             Dim i As Integer = 1
-            Dim arrSplit As Array = Split(SearchText, " ")
+            Dim arrSplit As Array = Split(CStr(e.Result), " ")
 
 
             For Each Row As UltraGridRow In Grd.Rows
@@ -311,8 +312,6 @@ SearchStart:
                 SearchTextChanged = False
                 GoTo SearchStart
             End If
-        Catch
-
         Finally
             ' Clears the flag so a request left over from this run does not restart the next one.
             SearchTextChanged = False
@@ -332,6 +331,16 @@ SearchStart:
         End If
         Grd.Visible = True
         Grd.EndUpdate()
+        If e.Error IsNot Nothing Then
+            frmPopUp.Hide()
+            btnDropDown.Visible = False
+            Core.NETCore.UI.ErrorHandler.HandleErr(e.Error, System.Reflection.MethodBase.GetCurrentMethod)
+            Exit Sub
+        End If
+        If CStr(e.Result) <> SearchText Then
+            Search(SearchText)
+            Exit Sub
+        End If
         SetButtonLayout()
     End Sub
 
