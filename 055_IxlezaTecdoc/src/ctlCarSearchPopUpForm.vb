@@ -114,7 +114,7 @@ Public Class ctlCarSearchPopUpForm
                                   "EngPS , 			" & _
                                   "EngMCode" & _
                                   " FROM		TECDOC_Cars " & _
-                                  "ORDER BY	Manu, Model, ModelFrom, Eng, " & _
+                                  "ORDER BY	Manu, Model, ModelFromNum, Eng, " & _
                                   " EngLit, EngKw, EngMCode " & _
                                   "			"
 
