@@ -60,7 +60,7 @@ Partial Class ctlGridPriceInfo
         Me.tlb1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 70.0!))
         Me.tlb1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.tlb1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.tlb1.Controls.Add(Me.lblMarze, 0, 4)
+        Me.tlb1.Controls.Add(Me.lblMarze, 1, 4)
         Me.tlb1.Controls.Add(Me.UltraLabel4, 0, 2)
         Me.tlb1.Controls.Add(Me.UltraLabel1, 0, 1)
         Me.tlb1.Controls.Add(Me.UltraLabel2, 1, 0)
