@@ -26,8 +26,8 @@ Public Class ctlGridPriceInfo
     Private Sub Init(ByVal item As InterfaceDefinition.RALMETEC.WebCatalogItem)
         If Not item Is Nothing Then
             If item.CatalogItem.Valid Then
-                ' Without a positive IDProdukt no label text is rewritten, so the previous item's
-                ' values stay while the table is still shown.
+                ' Without a positive IDProdukt the label texts are cleared while the table is still
+                ' shown.
                 If item.CatalogItemDetail.IDProdukt > 0 Then
                     Me.lblMOCBezDPH.Text = Format(item.CatalogItemDetail.Cena.CenaPultova, "# ### ##0.00")
                     ' DPHSazba is taken as a percentage, e.g. 100 at a rate of 21 gives 100 * 1.21
@@ -63,6 +63,13 @@ Public Class ctlGridPriceInfo
                         Me.lblSklademDodavatel.Appearance.FontData.Bold = Infragistics.Win.DefaultableBoolean.False
                     End If
                 Else
+                    Me.lblMOCBezDPH.Text = String.Empty
+                    Me.lblMOCsDPH.Text = String.Empty
+                    Me.lblPCBezDPH.Text = String.Empty
+                    Me.lblPCsDPH.Text = String.Empty
+                    Me.lblSkladem.Text = String.Empty
+                    Me.lblSklademDodavatel.Text = String.Empty
+                    Me.lblMarze.Text = String.Empty
                     Me.tlb1.Visible = True
                     Me.lblNoInSystem.Visible = False
                 End If
