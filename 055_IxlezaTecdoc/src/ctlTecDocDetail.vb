@@ -91,6 +91,7 @@ Public Class ctlTecDocDetail
     Dim WCres As InterfaceDefinition.RALMETEC.WebCatalogResult, TDres As InterfaceDefinition.RALMETEC.TecDocResult, SWset As InterfaceDefinition.StockViewSetting
     Dim IDs As List(Of Integer), t As Date, TDItem As InterfaceDefinition.RALMETEC.WebCatalogItem
     Dim NumberShort As String, NumberSearch As String
+    Dim FoundItem As InterfaceDefinition.RALMETEC.WebCatalogItem = Nothing
     Try
       IDs = New List(Of Integer)
       IDs.Add(BrandID)
@@ -108,16 +109,16 @@ Public Class ctlTecDocDetail
           ' "12 345" both become "12345". The first match wins.
           NumberShort = Replace(Replace(Replace(TDItem.TecDocItem.ArticleNo, " ", ""), ".", ""), "-", "")
           NumberSearch = Replace(Replace(Replace(No, " ", ""), ".", ""), "-", "")
-          ' iItem is replaced only when a number matches. With no match, the validity check below
-          ' sees whatever iItem already held.
-          If NumberShort = NumberSearch Then iItem = TDItem : Exit For
+          ' FoundItem is set only when a number matches. With no match, it stays Nothing and the
+          ' check below shows the message.
+          If NumberShort = NumberSearch Then FoundItem = TDItem : Exit For
         Next
       End If
-      If iItem.TecDocItem.Valid = False Then
+      If FoundItem Is Nothing OrElse FoundItem.TecDocItem.Valid = False Then
         Ixleza.Controls.UI.MsgboxTranslated("Žádná data ke zobrazení", MsgBoxStyle.OkOnly, Nothing, "")
         Exit Sub
       End If
-      Init(iItem, Section)
+      Init(FoundItem, Section)
     Catch ex As Exception
       ShowNoData()
       Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
@@ -150,6 +151,7 @@ Public Class ctlTecDocDetail
 
         ShowProgress()
         ShowSection(Section)
+        ClearDetail()
 
         ' The worker fills properties, images, applications and OE numbers. The part list below is
         ' loaded on the UI thread at the same time.
@@ -219,6 +221,10 @@ Public Class ctlTecDocDetail
       ' This runs on the worker thread. The four fields are read back in RunWorkerCompleted on the
       ' UI thread, so no control may be touched here. An exception is caught rather than rethrown,
       ' so the completed handler still runs and fills whatever lists are not Nothing.
+      Me.CarApplications = Nothing
+      Me.OEMNumbers = Nothing
+      Me.Images = Nothing
+      Me.TechProperties = Nothing
       Me.CarApplications = GetCarAplications(Me.iItem)
       Me.OEMNumbers = GetOEMNumbers(Me.iItem)
       Me.Images = GetTecDocImageIDs(Me.iItem)
