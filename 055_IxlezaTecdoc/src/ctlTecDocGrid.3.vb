@@ -232,7 +232,9 @@ Partial Public Class ctlTecDocGrid
             Dim fileData As Byte()
             fileData = response.data.array(0).docData
             memstream.Read(fileData, 0, fileData.Length)
-            Dim retVal As System.Drawing.Image = System.Drawing.Image.FromStream(memstream)
+            Dim decodedImage As System.Drawing.Image = System.Drawing.Image.FromStream(memstream)
+            Dim retVal As System.Drawing.Image = New Bitmap(decodedImage)
+            decodedImage.Dispose()
             binwriter.Close()
 
             If Not retVal Is Nothing Then
@@ -276,8 +278,10 @@ Partial Public Class ctlTecDocGrid
             binwriter.Close()
 
             If Not retVal Is Nothing Then
-                Dim NewBitmap As New Bitmap(retVal)
-                NewBitmap.Save(NewFileName)
+                Using NewBitmap As New Bitmap(retVal)
+                    NewBitmap.Save(NewFileName)
+                End Using
+                retVal.Dispose()
                 Return NewFileName
             Else
                 Return ""
