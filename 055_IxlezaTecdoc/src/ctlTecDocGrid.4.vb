@@ -262,35 +262,36 @@ Partial Public Class ctlTecDocGrid
         End Sub
 
         Private Sub BGRowDetails_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BGRowDetails.DoWork
-            If e.Cancel Then Return
+            Dim bw As System.ComponentModel.BackgroundWorker = DirectCast(sender, System.ComponentModel.BackgroundWorker)
+            If bw.CancellationPending Then Return
 
             Dim iRes = New InterfaceDefinition.RALMETEC.WebCatalogResult()
 
-            If e.Cancel Then Return
+            If bw.CancellationPending Then Return
 
             iRes.Add(iItem)
-            If e.Cancel Then Return
+            If bw.CancellationPending Then Return
 
             Dim iRQ As iNewFillRowDetailsRequestObject = e.Argument
-            If e.Cancel Then Return
+            If bw.CancellationPending Then Return
             iRQ.ResultSet = iRes
 
             Dim iTecDoc As Core.TecDocProxy.TecdocToCatService = Nothing
             Try
-                If e.Cancel Then Return
+                If bw.CancellationPending Then Return
                 ' An empty custom URL falls back to the proxy's default endpoint.
                 Dim url As String = Core.Setting.SettingForTecDoc.IxlezaCustomURL
-                If e.Cancel Then Return
+                If bw.CancellationPending Then Return
                 If url.Length > 0 Then
                     iTecDoc = New Core.TecDocProxy.TecdocToCatService(url)
                 Else
                     iTecDoc = New Core.TecDocProxy.TecdocToCatService()
                 End If
-                If e.Cancel Then Return
+                If bw.CancellationPending Then Return
                 iRQ.ResultSet = TecDocGetDetails(iTecDoc, iRQ.ResultSet)
-                If e.Cancel Then Return
+                If bw.CancellationPending Then Return
                 iImage = Get_catalogitem_imagethumbnail_tecdoc(iItem)
-                If e.Cancel Then Return
+                If bw.CancellationPending Then Return
             Catch
             Finally
                 ' The proxy is disposed on every exit path, including the early returns after a
@@ -322,7 +323,11 @@ Partial Public Class ctlTecDocGrid
                 BW.Write(r.data.array(0).docData)
                 Dim mas As Byte() = r.data.array(0).docData
                 MS.Read(mas, 0, mas.Length)
-                Dim I As Image = Image.FromStream(MS)
+                MS.Position = 0
+                Dim I As Image
+                Using src As Image = Image.FromStream(MS)
+                    I = New Bitmap(src)
+                End Using
                 BW.Close()
                 BW.Dispose()
                 MS.Dispose()
