@@ -72,6 +72,8 @@ Partial Public Class ctlTecDocGrid
                             End With
                         End With
                     Next
+                    ' The row now holds the image, so Dispose must not release it.
+                    iImage = Nothing
                 End If
 
             Catch ex As Exception
