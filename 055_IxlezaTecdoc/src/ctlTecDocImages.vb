@@ -5,6 +5,8 @@ Public Class ctlTecDocImages
     Private CurrentImageIndex As Integer = 0
     Public Sub Clear()
         pcImage.Image = Nothing
+        Me.Images = New ctlTecDocDetail.TecDocImages
+        CurrentImageIndex = 0
         CreatePageButtons(0)
         SetPageButtons()
     End Sub
@@ -16,7 +18,7 @@ Public Class ctlTecDocImages
             Me.iItem = Item
             CurrentImageIndex = 0
             ' Images are replaced only for a valid item; otherwise the set from the previous Init,
-            ' or the initial empty one, is kept.
+            ' or an empty one, is kept.
             If Item.TecDocItem.Valid Then Me.Images = Images
             If Me.Images.TecDocImagesCount > 0 Then
                 ShowImage()
@@ -61,12 +63,18 @@ Public Class ctlTecDocImages
         Dim byteArray As Byte() = response.data.array(0).docData
 
         ms.Read(byteArray, 0, byteArray.Length)
+        ms.Position = 0
         Dim Img As System.Drawing.Image
         Img = System.Drawing.Image.FromStream(ms)
-        bw.Close()
+        bw.Flush()
+        Dim oldImg As System.Drawing.Image = pcImage.Image
         pcImage.Image = Img
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Public Sub CreatePageButtons(ByVal PagesCount As Integer)
+        Do While pnPageButtons.Controls.Count > 0
+            pnPageButtons.Controls(0).Dispose()
+        Loop
         pnPageButtons.Controls.Clear()
         Dim b As Controls.IStandardButton
         For i = 0 To PagesCount - 1
