@@ -121,6 +121,7 @@ Public Class ctlTecDocReplacement
     Dim kniha1 As SqlClient.SqlDataAdapter = Nothing
 
     SqlCommand1.Connection = Database.Connection
+    Dim UUID As String = Nothing
     Try
       ' The TecDoc service is initialized on first use.
       If (Not TecDoc.Initialized) Then TecDoc.Init()
@@ -129,7 +130,6 @@ Public Class ctlTecDocReplacement
 
       If IDOblast = -1 Then Exit Sub
 
-      Dim UUID As String
       Dim RequestParameters2 As TecDocProxy.ArticleDirectSearchAllNumbers2Request = New TecDocProxy.ArticleDirectSearchAllNumbers2Request()
       Dim Response As New TecDocProxy.ArticleDirectSearchAllNumbersResponse()
       RequestParameters2.provider = CInt(Setting.SettingForTecDoc.Provider)
@@ -143,6 +143,8 @@ Public Class ctlTecDocReplacement
       ' Status 413 is reported to the user and nothing is loaded.
       If Response.status = 413 Then
         Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedStringByKey("<LS:82#>"), MsgBoxStyle.Information, Nothing, "")
+        Me.Cursor = Cursors.Default
+        Core.NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.Default)
         Exit Sub
       End If
 
@@ -157,7 +159,7 @@ Public Class ctlTecDocReplacement
       SqlCommand1.CommandText = "DBCC DBREINDEX (SHOP_TecDocConnector,'',50)"
       SqlCommand1.ExecuteNonQuery()
 
-      ' With no matches the grid keeps its previous data source.
+      ' With no matches the previous data source of the grid is emptied.
       If Response.data.array.Length > 0 Then
         nSQL &= "select * from "
         nSQL &= "(SELECT "
@@ -216,7 +218,11 @@ Public Class ctlTecDocReplacement
           Next
           ' The loop appends "UNION " (6 characters) after every carried row, so cutting the last
           ' 6 characters leaves one SELECT per carried group joined by UNION.
-          Query = Mid(Query, 1, Query.Length - 6)
+          If Query.Length > 0 Then
+            Query = Mid(Query, 1, Query.Length - 6)
+          Else
+            Query = "SELECT '' as GUID, 0 as ID_Skupina WHERE 1=0"
+          End If
           Query = "SELECT " & _
                   "   Skupiny.GUID, " & _
                   "          Skupiny.ID_Skupina ," & _
@@ -261,9 +267,17 @@ Public Class ctlTecDocReplacement
         grd.DisplayLayout.Bands(0).Columns("BasketButton").CellButtonAppearance.Image = My.Resources.ToBasket
         grd.DisplayLayout.Bands(0).Columns("BasketButton").CellButtonAppearance.ImageHAlign = Infragistics.Win.HAlign.Center
         grd.DisplayLayout.Bands(0).Columns("BasketButton").CellButtonAppearance.ImageVAlign = Infragistics.Win.VAlign.Middle
+      Else
+        If TypeOf grd.DataSource Is DataSet Then DirectCast(grd.DataSource, DataSet).Clear()
       End If
       Core.NETCore.Catalogs.Tecdoc.UI.ClearSession(UUID)
     Catch ex As Exception
+      If UUID IsNot Nothing Then
+        Try
+          Core.NETCore.Catalogs.Tecdoc.UI.ClearSession(UUID)
+        Catch
+        End Try
+      End If
       Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
     Finally
       Database.Close(kniha)
