@@ -271,7 +271,7 @@ Partial Public Class ctlTecDocSearchInterfaceFull
 
                 With lstCarManufacturers
                     If .Items.Count > 0 Then
-                        If SelectedID > 1 Then
+                        If SelectedID > -1 Then
                             Dim i As Integer
                             For i = 0 To .Items.Count - 1
 
