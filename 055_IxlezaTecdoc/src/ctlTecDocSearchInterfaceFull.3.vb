@@ -252,14 +252,16 @@ Partial Public Class ctlTecDocSearchInterfaceFull
 
         Try
 
-            ' Loading runs only when the node holds exactly one child, normally the -2 placeholder
-            ' added when the node was created.
+            ' Loading runs only when the node's one child is the -2 placeholder added when the node
+            ' was created.
             If ParentNode.Nodes.Count = 0 Or ParentNode.Nodes.Count > 1 Then
-                Exit Sub
+                Exit Try
             End If
 
             If ParentNode.Nodes(0).DataKey = -2 Then
                 ParentNode.Nodes.Remove(ParentNode.Nodes(0))
+            Else
+                Exit Try
             End If
 
             Request = New TecDocProxy.LinkedChildNodesAllLinkingTargetRequest
@@ -382,6 +384,7 @@ Partial Public Class ctlTecDocSearchInterfaceFull
                 End If
             End If
         Catch ex As Exception
+            Cursor = Cursors.Default
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
 
