@@ -26,6 +26,9 @@ Public Class nextiscustomlistview
         End Set
     End Property
     Public Sub Clear()
+        For i As Integer = Me.Controls.Count - 1 To 0 Step -1
+            Me.Controls(i).Dispose()
+        Next
         Me.Controls.Clear()
     End Sub
     Public Sub Add(ByVal Item As InterfaceDefinition.RALMETEC.WebCatalogItem)
