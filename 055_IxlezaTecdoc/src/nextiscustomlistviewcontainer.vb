@@ -60,11 +60,11 @@ Public Class nextiscustomlistviewcontainer
         Me.iResult = Result
         Me.iGroupByMode = GroupBy
         Me.iResult.Sort(WebCatalogResult.WebCatalogItemSortOrder.Brand, WebCatalogResult.WebCatalogItemSortMode.Name, WEB2Configuration.GetDefaultConfiguration, False, Nothing)
-        Call CreatePageButtons(iResult.PageCount)
         Call PopulateFilters()
         ' True stops ApplyFilters from rebuilding page buttons and icons, because the next lines
         ' do that here.
         Call ApplyFilters(True)
+        Call CreatePageButtons(iResult.PageCount)
         Call SetFilterButtons()
         ShowPage()
     End Sub
@@ -102,7 +102,7 @@ Public Class nextiscustomlistviewcontainer
     End Sub
 
     Private Sub ShowPage()
-
+        SetPageButtons()
     End Sub
 
     ' Expands all of the items in all of the groups
@@ -140,6 +140,9 @@ Public Class nextiscustomlistviewcontainer
     Public Sub CreatePageButtons(ByVal PagesCount As Integer)
         Dim btnNew As Ixleza.Controls.IStandardButton
         ' Buttons are rebuilt from scratch; a count of 0 leaves the panel empty.
+        For iOld As Integer = pnPageButtons.Controls.Count - 1 To 0 Step -1
+            pnPageButtons.Controls(iOld).Dispose()
+        Next
         pnPageButtons.Controls.Clear()
         For i As Integer = 1 To PagesCount
             btnNew = New Ixleza.Controls.IStandardButton
@@ -354,6 +357,7 @@ Public Class nextiscustomlistviewcontainer
                 ' Set buttons enabled state
                 UltraToolbarsManager1.Tools("brand").SharedProps.Enabled = False
                 UltraToolbarsManager1.Tools("name").SharedProps.Enabled = False
+                UltraToolbarsManager1.Tools("status").SharedProps.Enabled = False
                 UltraToolbarsManager1.Tools("ClearFilters").SharedProps.Enabled = False
 
                 ' Page sizer
