@@ -4,6 +4,7 @@ Imports System.ComponentModel
 Public Class nextiscustomlistviewgroup
     Private iKey As String = ""
     Private iText As String = ""
+    Private iExpanded As Boolean = False
 
     Public Sub New(ByVal Key As String, ByVal Text As String, ByVal GroupSpacing As Integer, ByVal Expanded As Boolean)
         MyBase.New()
@@ -69,20 +70,17 @@ Public Class nextiscustomlistviewgroup
 
     Default Public ReadOnly Property Item(ByVal Index As Integer) As nextiscustomlistviewitem
         Get
-            ' Reads the child at position Index * 2, so Index 3 returns Controls(6).
-            Return Me.pnGroupItems.Controls((Index * 2))
+            ' Add inserts each item at index 0, so the child order is the reverse of add order.
+            Return CType(Me.pnGroupItems.Controls(Me.pnGroupItems.Controls.Count - 1 - Index), nextiscustomlistviewitem)
         End Get
     End Property
 
     Public Property Expanded As Boolean
         Get
-            If Me.pnGroupItems.Visible = False Then
-                Return False
-            Else
-                Return True
-            End If
+            Return iExpanded
         End Get
         Set(ByVal Value As Boolean)
+            iExpanded = Value
             Try
                 If Value = True Then
                     Me.pnGroupItems.Visible = True
