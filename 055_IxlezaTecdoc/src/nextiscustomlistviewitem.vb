@@ -169,6 +169,7 @@ Public Class nextiscustomlistviewitem
             binwriter.Write(response.data.array(0).docData)
             Dim DataBin As Byte() = response.data.array(0).docData
             MemorySream.Read(DataBin, 0, DataBin.Length)
+            MemorySream.Position = 0
 
             Dim bmp As System.Drawing.Image
             bmp = System.Drawing.Image.FromStream(MemorySream)
