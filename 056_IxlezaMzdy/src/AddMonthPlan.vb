@@ -85,6 +85,7 @@ Public Class AddMonthPlan
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Me.DialogResult = Windows.Forms.DialogResult.None
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
@@ -132,6 +133,7 @@ Public Class AddMonthPlan
             End If
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Return False
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
@@ -147,6 +149,7 @@ Public Class AddMonthPlan
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Call Ulozit()
+                If Me.DialogResult = Windows.Forms.DialogResult.None Then e.Cancel = True
             Else
                 e.Cancel = True
                 ' Resetting to None keeps a later close by the X button from being treated as OK
