@@ -110,6 +110,7 @@ Public Class AddMonthPlanSalesman
 
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Me.DialogResult = Windows.Forms.DialogResult.None
         Finally
             NETCore.Database.Close(DbCmd)
         End Try
@@ -174,6 +175,7 @@ Public Class AddMonthPlanSalesman
 
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Return False
         Finally
             NETCore.Database.Close(DbCmd)
         End Try
@@ -192,6 +194,7 @@ Public Class AddMonthPlanSalesman
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() = True Then
                 Ulozit()
+                e.Cancel = (Me.DialogResult = Windows.Forms.DialogResult.None)
             Else
                 e.Cancel = True
                 Me.DialogResult = Windows.Forms.DialogResult.None
