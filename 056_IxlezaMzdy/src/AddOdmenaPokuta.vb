@@ -142,6 +142,7 @@ Public Class AddOdmenaPokuta
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             Call Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+            Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         Finally
             Call Core.NETCore.Database.Close(cmd)
@@ -151,9 +152,10 @@ Public Class AddOdmenaPokuta
     Private Sub AddOdmenaPokuta_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Select Case Me.DialogResult
             Case Windows.Forms.DialogResult.OK
-                ' A failed check cancels the close and resets DialogResult to None, so the dialog
-                ' stays open and the next close is judged again.
-                If ValidateForm() Then Call Ulozit() Else e.Cancel = True : Me.DialogResult = Windows.Forms.DialogResult.None
+                ' A failed check or save cancels the close and resets DialogResult to None, so the
+                ' dialog stays open and the next close is judged again.
+                If ValidateForm() Then Call Ulozit() Else Me.DialogResult = Windows.Forms.DialogResult.None
+                If Me.DialogResult = Windows.Forms.DialogResult.None Then e.Cancel = True
             Case Else
                 ' Cancel, Esc and the title-bar close all come here, so in add mode the
                 ' placeholder row is removed.
