@@ -53,11 +53,13 @@ Public Class ctlPriplatkySrazky
             SQL = AxFindBar1.SQL_GetTextQry(SQL)
 
             Dim cmd As New SqlClient.SqlCommand(SQL, Core.NETCore.Database.Connection)
-            Dim dt As New DataTable()
-            dt.Load(cmd.ExecuteReader())
-            grd.DataSource = dt
-
-            Core.NETCore.Database.Close(cmd)
+            Try
+                Dim dt As New DataTable()
+                dt.Load(cmd.ExecuteReader())
+                grd.DataSource = dt
+            Finally
+                Core.NETCore.Database.Close(cmd)
+            End Try
 
             ' When the find bar reports a different view, the existing column widths are left as
             ' they are.
