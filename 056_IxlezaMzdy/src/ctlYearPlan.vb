@@ -21,16 +21,16 @@ Public Class ctlYearPlan
                       "						LEFT JOIN v_Uzivatele_Jmeno ON v_Uzivatele_Jmeno.ID = BI_YearPlan.CreationIDUser " & _
                       "						LEFT JOIN PROVOZOVNY_CIS_Strediska Strediska ON Strediska.ID=BI_YearPlan.ID_Stredisko" & _
                       " ORDER BY		year desc "
+        Dim cmd As SqlDataAdapter = Nothing
         Try
-            Dim cmd As SqlDataAdapter
             Dim ds As New DataSet
             cmd = New SqlDataAdapter(SQL, Database.Connection)
             cmd.Fill(ds, "dTables")
             grd.SetDataBinding(ds, "dTables")
-            Database.Close(cmd)
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
+            Database.Close(cmd)
             ' Runs even when loading fails, so Edit and Delete always match the current selection.
             SetTlacitka()
         End Try
