@@ -73,8 +73,8 @@ Public Class frmNavrhMezd
                                       " ID_Navrh=" & Me.iIDNavrh
 
 
-            ' Detail rows are limited to items of the same proposal, so every child row has a
-            ' parent in Tbl1.
+            ' Detail rows are limited to items of the same proposal that Tbl1 lists (same join to
+            ' v_UZIVATELE_Jmeno), so every child row has a parent in Tbl1.
             Dim iSQL2 As String = "SELECT " & _
                               " MZDY_Navrhy_Polozky_Detaily.ID, " & _
                               " MZDY_Navrhy_Polozky_Detaily.ID_Polozka, " & _
@@ -87,7 +87,7 @@ Public Class frmNavrhMezd
                               " FROM " & _
                               " MZDY_Navrhy_Polozky_Detaily " & _
                               " JOIN " & _
-                              " (SELECT ID FROM MZDY_Navrhy_Polozky WHERE ID_Navrh=" & Me.iIDNavrh & ") DTBL ON DTBL.ID=MZDY_Navrhy_Polozky_Detaily.ID_Polozka"
+                              " (SELECT MZDY_Navrhy_Polozky.ID FROM MZDY_Navrhy_Polozky JOIN v_UZIVATELE_Jmeno ON v_UZIVATELE_Jmeno.ID=MZDY_Navrhy_Polozky.ID_Osoba WHERE MZDY_Navrhy_Polozky.ID_Navrh=" & Me.iIDNavrh & ") DTBL ON DTBL.ID=MZDY_Navrhy_Polozky_Detaily.ID_Polozka"
 
 
             Dim iAdapter1 As SqlClient.SqlDataAdapter
