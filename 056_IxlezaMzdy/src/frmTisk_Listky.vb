@@ -41,6 +41,7 @@ Public Class frmTisk_Listky
                 Application.DoEvents()
             End Try
         Catch
+            Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
     End Sub
 
@@ -59,7 +60,7 @@ Public Class frmTisk_Listky
         Print()
     End Sub
     Private Sub CboDokument_EditorButtonClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles CboDokument.EditorButtonClick
-        If e.Button.Key = "Set" Then Core.Printing.UI.EditReportSeting(Me.CboDokument.SelectedItem.DataValue)
+        If e.Button.Key = "Set" AndAlso Me.CboDokument.SelectedItem IsNot Nothing Then Core.Printing.UI.EditReportSeting(Me.CboDokument.SelectedItem.DataValue)
     End Sub
 
     Private Sub CboDokument_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboDokument.ValueChanged
@@ -90,7 +91,7 @@ Public Class frmTisk_Listky
     Private Sub BtnNahled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNahled.Click
         Try
             ' Preview takes the printer's display text, whereas Print passes its data value.
-            Core.Printing.Print.NahledTisk(Me.CboDokument.SelectedItem.DataValue, Me.iIDPolozka, "", "", "", "", Me.CboTiskarna.SelectedItem.DisplayText, Core.Printing.Enums.QryType.ITEM, "Faktura : " & i_DokladCislo)
+            Core.Printing.Print.NahledTisk(Me.CboDokument.SelectedItem.DataValue, Me.iIDPolozka, "", "", "", "", Me.CboTiskarna.SelectedItem.DisplayText, Core.Printing.Enums.QryType.ITEM, "Mzdový list")
         Catch
             Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
