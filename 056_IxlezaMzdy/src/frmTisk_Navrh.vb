@@ -50,7 +50,7 @@ Public Class frmTisk_Navrh
     End Sub
 
     Private Sub CboDokument_EditorButtonClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles CboDokument.EditorButtonClick
-        If e.Button.Key = "Set" Then
+        If e.Button.Key = "Set" AndAlso CboDokument.SelectedItem IsNot Nothing Then
             Core.Printing.UI.EditReportSeting(CboDokument.SelectedItem.DataValue)
         End If
     End Sub
@@ -84,7 +84,7 @@ Public Class frmTisk_Navrh
 
     Private Sub BtnNahled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNahled.Click
         Try
-            Core.Printing.Print.NahledTisk(CboDokument.SelectedItem.DataValue, iIDNavrh, "", "", "", "", CboTiskarna.SelectedItem.DisplayText, QryType.TisknoutZTabulky, "Faktura : " & i_DokladCislo)
+            Core.Printing.Print.NahledTisk(CboDokument.SelectedItem.DataValue, iIDNavrh, "", "", "", "", CboTiskarna.SelectedItem.DisplayText, QryType.TisknoutZTabulky, "Tisk mzdy")
         Catch : Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "") : End Try
     End Sub
 
