@@ -250,7 +250,7 @@ Public Class AX_Cross_Vlastnosti
             End Select
 
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 End Class
