@@ -35,6 +35,7 @@ Public Class AddServicingTyp
         Else
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
         End If
+        obj.Dispose()
         Me.Close()
     End Sub
 
@@ -50,6 +51,7 @@ Public Class AddServicingTyp
         Else
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
         End If
+        obj.Dispose()
         Me.Close()
     End Sub
 End Class
