@@ -45,6 +45,9 @@ Public Class AddServicing_OEM
             If rs.EOF = False Then
                 Ixleza.Controls.UI.MsgboxTranslated("Takový díl již v rozkladu existuje.", MsgBoxStyle.Information, Nothing, "")
                 rs.Close()
+                rs.Open("DELETE CROSS_Rozklady where ID=" & Val(Me.Tag), CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockReadOnly)
+                rs = Nothing
+                Me.DialogResult = Windows.Forms.DialogResult.Cancel
                 Exit Sub
             End If
             rs.Close()
