@@ -42,6 +42,9 @@ Public Class AddServicing_Vlastni
             If rs.EOF = False Then
                 Ixleza.Controls.UI.MsgboxTranslated("Takový díl již v rozkladu existuje.", MsgBoxStyle.Information, Nothing, "")
                 rs.Close()
+                rs.Open("DELETE CROSS_Rozklady where ID=" & Val(Me.Tag), CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockReadOnly)
+                rs = Nothing
+                Me.DialogResult = Windows.Forms.DialogResult.Cancel
                 Exit Sub
             End If
             rs.Close()
