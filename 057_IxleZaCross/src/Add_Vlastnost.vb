@@ -74,17 +74,18 @@ Public Class Add_Vlastnost
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim obj As Get_Vlastnost = New Get_Vlastnost()
+        Using obj As Get_Vlastnost = New Get_Vlastnost()
 
-        obj.Synaptic_Cross_Editors_Vlastnosti1.Nacist()
+            obj.Synaptic_Cross_Editors_Vlastnosti1.Nacist()
 
-        If obj.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            ' Get_Vlastnost returns the chosen property ID in Tag, and -1 means nothing was
-            ' chosen.
-            If Val(obj.Tag) <> -1 Then
-                NETCore.Produkty.UI.FillListOfTechnicalProperties(Me.CboVlastnost, Val(obj.Tag & ""), True)
+            If obj.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+                ' Get_Vlastnost returns the chosen property ID in Tag, and -1 means nothing was
+                ' chosen.
+                If Val(obj.Tag) <> -1 Then
+                    NETCore.Produkty.UI.FillListOfTechnicalProperties(Me.CboVlastnost, Val(obj.Tag & ""), True)
+                End If
             End If
-        End If
+        End Using
     End Sub
 
     Private Sub Add_Vlastnost_OnDeleteNewCanceled() Handles MyBase.OnDeleteNewCanceled
