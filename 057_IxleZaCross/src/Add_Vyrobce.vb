@@ -1,5 +1,6 @@
 Public Class Add_Vyrobce
     Public AddNewMode As Boolean = False
+    Private BlankRowDeleted As Boolean = False
 
     Sub Nacist()
         Dim Rs As New ADODB.Recordset
@@ -42,8 +43,16 @@ Public Class Add_Vyrobce
         If AddNewMode = True Then
             ' In add mode the blank row exists before the dialog opens, so cancelling removes it.
             Core.NETCore.Database.DeleteRecord("CROSS_Vyrobci", CInt(Val(Me.Tag)), False, "")
+            BlankRowDeleted = True
         End If
         Me.Close()
+    End Sub
+
+    Private Sub Add_Vyrobce_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If AddNewMode = True AndAlso Not BlankRowDeleted AndAlso Me.DialogResult <> System.Windows.Forms.DialogResult.OK Then
+            Core.NETCore.Database.DeleteRecord("CROSS_Vyrobci", CInt(Val(Me.Tag)), False, "")
+            BlankRowDeleted = True
+        End If
     End Sub
     Private Sub NacistVyrobce(ByVal SelectedID As Integer)
         Dim I As Integer
@@ -66,8 +75,8 @@ Public Class Add_Vyrobce
     End Sub
     Private Function TestVyrobceExist() As Boolean
         Dim Rs As New ADODB.Recordset
-        ' Quotes are doubled, but % and _ in the name still act as LIKE wildcards.
-        Rs.Open("SELECT * from CROSS_Vyrobci where Nazev like '" & Replace(Trim(TxtNazev.Text), "'", "''") & "'", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+        ' Quotes are doubled, and the name is compared with "=", so % and _ in it match literally.
+        Rs.Open("SELECT * from CROSS_Vyrobci where Nazev = '" & Replace(Trim(TxtNazev.Text), "'", "''") & "'", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         If Not Rs.EOF Then TestVyrobceExist = True Else TestVyrobceExist = False
         Rs.Close()
         Rs = Nothing
