@@ -58,7 +58,8 @@ Public Class Editor_Vyrobci
     End Sub
 
     Private Sub UltraButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton1.Click
-        ' Expects a selected row in each grid, as does the replace handler above.
+        ' Does nothing unless each grid has a selected row.
+        If AX_Cross_Vyrobci1.Grd.Selected.Rows.Count = 0 OrElse AX_Cross_Vyrobci2.Grd.Selected.Rows.Count = 0 Then Exit Sub
         If AX_Cross_Vyrobci1.Grd.Selected.Rows(0).Cells.Item("ID").Value = AX_Cross_Vyrobci2.Grd.Selected.Rows(0).Cells.Item("ID").Value Then
             Ixleza.Controls.UI.MsgboxTranslated("Nelze sloučit stejné výrobce", MsgBoxStyle.Information, Nothing, "")
             Exit Sub
@@ -68,6 +69,7 @@ Public Class Editor_Vyrobci
             ' Only the right-hand list is reloaded after the merge dialog.
             AX_Cross_Vyrobci2.Nacist("", -1)
         End If
+        objFrm.Dispose()
     End Sub
 
     Private Sub UltraButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton2.Click
@@ -80,5 +82,6 @@ Public Class Editor_Vyrobci
             AX_Cross_Vyrobci1.Nacist("", -1)
             AX_Cross_Vyrobci2.Nacist("", -1)
         End If
+        objFrm.Dispose()
     End Sub
 End Class
