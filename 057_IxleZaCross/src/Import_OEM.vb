@@ -67,9 +67,12 @@ Public Class Import_OEM
 
     Private Sub StartTHR()
 
+        Dim IDRelace As Integer
+        Dim Otevreno As Boolean = False
+
         Try
 
-            Dim IDRelace As Integer = Import.ImportSessions.CreateSession("Import OE čísel (cross)", "", CtlDataSource1.File)
+            IDRelace = Import.ImportSessions.CreateSession("Import OE čísel (cross)", "", CtlDataSource1.File)
 
             Dim CisloVyrobce As String = ""
             Dim CisloSkupiny As String = ""
@@ -86,6 +89,7 @@ Public Class Import_OEM
 
             I = 0
             CtlDataSource1.Reopen()
+            Otevreno = True
 
             While CtlDataSource1.Data.Read
 
@@ -147,6 +151,7 @@ Public Class Import_OEM
 
             End While
 
+            Otevreno = False
             CtlDataSource1.Close()
 
 ENDSTOP:
@@ -160,6 +165,14 @@ ENDSTOP:
 
         Catch ex As Exception
             UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+            If Otevreno Then
+                CtlDataSource1.Close()
+                Import.ImportSessions.EndSession(IDRelace, "")
+            End If
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         End Try
     End Sub
 
