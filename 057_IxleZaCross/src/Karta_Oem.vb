@@ -4,6 +4,7 @@ Public Class Karta_Oem
     Dim AddNewMode As Boolean = False
     Dim Loaded As Boolean = False
     Private iIDSkupiny As Integer = -1
+    Private SaveFailed As Boolean = False
     Public Event AfterAddGroup()
 
     Public Sub New(ByVal ID As Integer, ByVal AddNewMode As Boolean)
@@ -61,6 +62,7 @@ Public Class Karta_Oem
                     ' Appending "" turns a DBNull column into an empty string before Trim.
                     TxtCislo.Text = Trim(reader.Item("OEM_Cislo") & "")
                     TxtNazev.Text = Trim(reader.Item("Nazev_2") & "")
+                    TxtNazev.Tag = Val(reader.Item("ID_Nazev") & "")
                     TxtPopis.Text = Trim(reader.Item("Poznamka") & "")
 
                     ' Val of an empty or NULL brand ID gives 0, which is also what the Tag holds
@@ -137,6 +139,7 @@ Public Class Karta_Oem
         Core.NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.WaitCursor)
         Application.DoEvents()
 
+        SaveFailed = False
         Try
             ' This only UPDATEs the record with ID iID and never inserts, so the record must exist
             ' already, also for a new card. ID_Vyrobce comes from the brand Tag, and an empty Tag
@@ -158,6 +161,7 @@ Public Class Karta_Oem
             LastUsedNameUserSettings = TxtNazev.Text.Trim
 
         Catch ex As Exception
+            SaveFailed = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
@@ -288,6 +292,7 @@ Public Class Karta_Oem
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() = True Then
                 Ulozit()
+                If SaveFailed Then e.Cancel = True
             Else
                 e.Cancel = True
             End If
@@ -362,9 +367,9 @@ Public Class Karta_Oem
 
         Dim cmd As SqlClient.SqlCommand
         ' ID<>iID leaves this card out, so saving an unchanged number does not count as a
-        ' duplicate. Because the match is LIKE, "%" or "_" in the number work as wildcards, so
-        ' "AB_1" also counts an existing "ABX1".
-        cmd = New SqlClient.SqlCommand("SELECT count(ID) as cid FROM CROSS_Oem where OEM_Cislo like @Cislo AND ID_Vyrobce=" & Val(txtVyrobce.Tag & "") & " AND ID<>" & iID & " ", Core.NETCore.Database.Connection)
+        ' duplicate. The number is compared with "=", so "%" or "_" in it have no special
+        ' meaning.
+        cmd = New SqlClient.SqlCommand("SELECT count(ID) as cid FROM CROSS_Oem where OEM_Cislo = @Cislo AND ID_Vyrobce=" & Val(txtVyrobce.Tag & "") & " AND ID<>" & iID & " ", Core.NETCore.Database.Connection)
         cmd.Parameters.AddWithValue("@Cislo", TxtCislo.Text & "")
 
         ' A NULL or empty result counts as 0.
