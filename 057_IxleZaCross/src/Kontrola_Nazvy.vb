@@ -41,8 +41,9 @@ Public Class Kontrola_Nazvy
     Private Function Test(ByVal Nazev As String) As Boolean
         Dim Rs As New Recordset
         Rs.Open("SELECT * from SKLAD_CIS_Nazvy where Nazev like '" & Replace(Nazev, "'", "''") & "' ", CurrentConnection.mdCurrent.ADO, 2, 3)
-        If Not Rs.EOF Then Return True
-        Return False
+        Dim Nalezen As Boolean = Not Rs.EOF
+        Rs.Close()
+        Return Nalezen
     End Function
 
     Private Sub SavePrevodnik()
