@@ -33,8 +33,10 @@ Public Class Kontrola_Vyrobci
         ' LIKE is used, so % and _ in a name act as wildcards; single quotes are doubled.
         rs.Open("SELECT * from CROSS_Vyrobci where Nazev like '" & Replace(Nazev & "", "'", "''") & "' ", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         If rs.EOF = False Then
+            rs.Close()
             Return True
         End If
+        rs.Close()
         Return False
     End Function
 
@@ -45,10 +47,10 @@ Public Class Kontrola_Vyrobci
 
                 ' Deleting first keeps at most one mapping per imported name, and an empty correct
                 ' name is then stored as a cleared mapping.
-                rs.Open("DELETE     CROSS_PD_Vyrobci WHERE      Vyrobce_Puvodni like '" & Replace(LstNazvy.Items(i).Text, "'", "''") & "' ", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+                rs.Open("DELETE     CROSS_PD_Vyrobci WHERE      Vyrobce_Puvodni = '" & Replace(LstNazvy.Items(i).Text, "'", "''") & "' ", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
                 rs.Open("SELECT * from CROSS_PD_Vyrobci " & _
-                        "WHERE      Vyrobce_Puvodni like '" & Replace(LstNazvy.Items(i).Text, "'", "''") & "' " & _
+                        "WHERE      Vyrobce_Puvodni = '" & Replace(LstNazvy.Items(i).Text, "'", "''") & "' " & _
                         "AND            Vyrobce_Spravny like '" & Replace(LstNazvy.Items(i).SubItems(1).Text, "'", "''") & "' ", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
                 If rs.EOF = True Then
                     rs.Close()
@@ -95,6 +97,7 @@ Public Class Kontrola_Vyrobci
                     polozka = Val(frm.Tag)
                 End If
             End If
+            frm.Dispose()
             LstNazvy.SelectedItems(0).SubItems(1).Text = Core.NETCore.Prevodniky.Cross.NazevVyrobce(polozka)
         Catch ex As Exception
 
