@@ -80,6 +80,7 @@ Public Class Synaptic_Cross_Editors_Vlastnosti
         If Frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Nacist()
         End If
+        Frm.Dispose()
     End Sub
 
     ''' <summary>
@@ -95,6 +96,7 @@ Public Class Synaptic_Cross_Editors_Vlastnosti
         If Frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Nacist()
         End If
+        Frm.Dispose()
     End Sub
 
     Private Sub Delete()
@@ -134,7 +136,7 @@ Public Class Synaptic_Cross_Editors_Vlastnosti
         Try
             Edit()
         Catch ex As System.Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
