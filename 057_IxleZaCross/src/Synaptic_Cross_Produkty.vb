@@ -81,11 +81,11 @@ Public Class Synaptic_Cross_Produkty
 
     Private Sub Grd_Ukoly_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grd.DoubleClick
         Try
-            ' Cells(0) is the product ID. With no row selected, Rows(0) throws and the
-            ' double-click silently does nothing.
+            ' Cells(0) is the product ID. With no row selected, the double-click does nothing.
+            If Grd.Selected.Rows.Count = 0 Then Exit Sub
             Core.NETCore.Produkty.Skupina.GetNew.Open(CInt(Grd.Selected.Rows(0).Cells(0).Text))
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 
     End Sub
