@@ -226,9 +226,9 @@ Public Class Synaptic_Cross_Replacing
 
     Private Sub Grd_InitializeRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) Handles Grd.InitializeRow
         Try
-            ' Band 0 rows in OE mode have no Vyrobce column. The lookup throws and the empty catch
-            ' skips all formatting for that row.
-            If Trim(e.Row.Cells("Vyrobce").Value & "") = "" Then
+            ' Band 0 rows in OE mode have no Vyrobce or TypVyrobce column, so those lookups are
+            ' skipped for them.
+            If e.Row.Band.Columns.Exists("Vyrobce") AndAlso Trim(e.Row.Cells("Vyrobce").Value & "") = "" Then
                 ' The placeholder is written into the cell value, so an export shows it instead of
                 ' an empty cell.
                 e.Row.Cells("Vyrobce").Value = "<---<není>--->"
@@ -243,7 +243,7 @@ Public Class Synaptic_Cross_Replacing
             End If
 
             ' A null type becomes "" and Val gives 0, which falls to black.
-            Select Case Val(e.Row.Cells("TypVyrobce").Value & "")
+            Select Case If(e.Row.Band.Columns.Exists("TypVyrobce"), Val(e.Row.Cells("TypVyrobce").Value & ""), 0)
                 Case 1
                     e.Row.Appearance.ForeColor = Color.RoyalBlue
                 Case 2
@@ -351,28 +351,37 @@ Public Class Synaptic_Cross_Replacing
                 If Ixleza.Controls.UI.MsgboxTranslated("Přejete si odstranit spojení na vybraná čísla?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
 
                 ' Each DELETE commits on its own. If one fails, the earlier ones stay done and the
-                ' catch skips the reload below.
+                ' catch reloads the grid.
                 For i = 0 To Grd.Selected.Rows.Count - 1
                     If Grd.Selected.Rows(i).Band.Index = 0 Then
                         cmd = New SqlCommand("DELETE CROSS_Connection where ID=@ID", NETCore.Database.Connection)
                         cmd.Parameters.AddWithValue("@ID", Grd.Selected.Rows(i).Cells("ID_Spojeni").Value)
-                        cmd.ExecuteNonQuery()
-
-                        NETCore.Database.Close(cmd)
+                        Try
+                            cmd.ExecuteNonQuery()
+                        Finally
+                            NETCore.Database.Close(cmd)
+                        End Try
                     ElseIf Grd.Selected.Rows(i).Band.Index = 1 Then
                         cmd = New SqlCommand("DELETE CROSS_Connection where ID=@ID", NETCore.Database.Connection)
                         ' A band 1 row is another OE number's connection to the same product.
                         ' Deleting it removes that other OE's link, not this OE's.
                         cmd.Parameters.AddWithValue("@ID", Grd.Selected.Rows(i).Cells("ID_Spojeni_2").Value)
-                        cmd.ExecuteNonQuery()
-
-                        NETCore.Database.Close(cmd)
+                        Try
+                            cmd.ExecuteNonQuery()
+                        Finally
+                            NETCore.Database.Close(cmd)
+                        End Try
                     End If
                 Next
                 Nacist()
 
             Catch ex As Exception
                 UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+                Try
+                    Nacist()
+                Catch ex2 As Exception
+                    UI.ErrorHandler.HandleErr(ex2, System.Reflection.MethodBase.GetCurrentMethod)
+                End Try
             End Try
         End If
 
@@ -384,14 +393,17 @@ Public Class Synaptic_Cross_Replacing
                 For i = 0 To Grd.Selected.Rows.Count - 1
                     cmd = New SqlCommand("DELETE CROSS_Connection where ID=@ID", NETCore.Database.Connection)
                     cmd.Parameters.AddWithValue("@ID", Grd.Selected.Rows(i).Cells("ID_Spojeni").Value)
-                    cmd.ExecuteNonQuery()
-
-                    NETCore.Database.Close(cmd)
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        NETCore.Database.Close(cmd)
+                    End Try
                 Next
                 Nacist()
 
             Catch ex As Exception
                 UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+                Nacist()
             End Try
         End If
     End Sub
