@@ -201,14 +201,15 @@ Public Class Synaptic_Cross_Rozklad_Oem
 
     Private Sub Grd2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grd2.DoubleClick
         Try
-            Dim ObjektTemp As Add_RozkladOem = New Add_RozkladOem
-            ' With no row selected, Rows(0) throws, and the empty Catch turns the double-click
-            ' into a no-op.
-            ObjektTemp.Tag = Val(Grd2.Selected.Rows(0).Cells("ID").Value)
-            ObjektTemp.Nacist()
-            If ObjektTemp.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Nacist()
-            End If
+            Using ObjektTemp As Add_RozkladOem = New Add_RozkladOem
+                ' With no row selected, Rows(0) throws, and the empty Catch turns the double-click
+                ' into a no-op.
+                ObjektTemp.Tag = Val(Grd2.Selected.Rows(0).Cells("ID").Value)
+                ObjektTemp.Nacist()
+                If ObjektTemp.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    Nacist()
+                End If
+            End Using
         Catch ex As Exception
 
         End Try
@@ -219,43 +220,51 @@ Public Class Synaptic_Cross_Rozklad_Oem
         Try
             Select Case e.Tool.Key
                 Case Is = "Add"
-                    Dim ObjektTemp As Add_RozkladOem = New Add_RozkladOem
-                    ' A new ID is reserved first. If a row with that ID already exists, it is tied
-                    ' to this card before the dialog opens, with ID_Dil set to -1 until a part is
-                    ' chosen.
-                    ObjektTemp.Tag = NETCore.Database.NewID("CROSS_Rozklady")
+                    Using ObjektTemp As Add_RozkladOem = New Add_RozkladOem
+                        ' A new ID is reserved first. If a row with that ID already exists, it is tied
+                        ' to this card before the dialog opens, with ID_Dil set to -1 until a part is
+                        ' chosen.
+                        ObjektTemp.Tag = NETCore.Database.NewID("CROSS_Rozklady")
 
-                    ' pridani do databaze pokud to neni novy zaznam
-                    Dim rs As ADODB.Recordset
-                    rs = New ADODB.Recordset
-                    rs.Open("SELECT * from CROSS_Rozklady where ID=" & Val(ObjektTemp.Tag), mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
-                    ' If no row exists for the reserved ID, nothing is written here, and the
-                    ' dialog still opens in add mode.
-                    If Not rs.EOF Then
-                        rs.Fields("ID_Typ_Celek").Value = Me.p_TypCisla
-                        ' The value 2 matches the ID_Typ_Dil filter in Nacist, so the new row
-                        ' appears after the reload.
-                        rs.Fields("ID_Typ_Dil").Value = 2
-                        rs.Fields("ID_Celek").Value = Val(Me.p_KartaID)
-                        rs.Fields("ID_Dil").Value = -1
-                        rs.Update()
-                    End If
-                    rs.Close()
-                    rs = Nothing
+                        ' pridani do databaze pokud to neni novy zaznam
+                        Dim rs As ADODB.Recordset
+                        rs = New ADODB.Recordset
+                        Try
+                            rs.Open("SELECT * from CROSS_Rozklady where ID=" & Val(ObjektTemp.Tag), mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+                            ' If no row exists for the reserved ID, nothing is written here, and the
+                            ' dialog still opens in add mode.
+                            If Not rs.EOF Then
+                                rs.Fields("ID_Typ_Celek").Value = Me.p_TypCisla
+                                ' The value 2 matches the ID_Typ_Dil filter in Nacist, so the new row
+                                ' appears after the reload.
+                                rs.Fields("ID_Typ_Dil").Value = 2
+                                rs.Fields("ID_Celek").Value = Val(Me.p_KartaID)
+                                rs.Fields("ID_Dil").Value = -1
+                                rs.Update()
+                            End If
+                        Finally
+                            If rs.State = ADODB.ObjectStateEnum.adStateOpen Then
+                                If rs.EditMode <> ADODB.EditModeEnum.adEditNone Then rs.CancelUpdate()
+                                rs.Close()
+                            End If
+                        End Try
+                        rs = Nothing
 
-                    ObjektTemp.AddNewMode = True
-                    ObjektTemp.Nacist()
-                    If ObjektTemp.ShowDialog = Windows.Forms.DialogResult.OK Then
-                        Nacist()
-                    End If
+                        ObjektTemp.AddNewMode = True
+                        ObjektTemp.Nacist()
+                        If ObjektTemp.ShowDialog = Windows.Forms.DialogResult.OK Then
+                            Nacist()
+                        End If
+                    End Using
 
                 Case Is = "Edit"
-                    Dim ObjektTemp As Add_RozkladOem = New Add_RozkladOem
-                    ObjektTemp.Tag = Val(Grd2.Selected.Rows(0).Cells(0).Text)
-                    ObjektTemp.Nacist()
-                    If ObjektTemp.ShowDialog = Windows.Forms.DialogResult.OK Then
-                        Nacist()
-                    End If
+                    Using ObjektTemp As Add_RozkladOem = New Add_RozkladOem
+                        ObjektTemp.Tag = Val(Grd2.Selected.Rows(0).Cells(0).Text)
+                        ObjektTemp.Nacist()
+                        If ObjektTemp.ShowDialog = Windows.Forms.DialogResult.OK Then
+                            Nacist()
+                        End If
+                    End Using
                 Case Is = "Delete"
                     ' Answering No leaves the method before the button state is refreshed.
                     If UI.MsgboxTranslated("Opravdu odstranit vybranou položku rozkladu ?", MsgBoxStyle.YesNo, Nothing, "") <> MsgBoxResult.Yes Then Exit Sub
@@ -274,7 +283,8 @@ Public Class Synaptic_Cross_Rozklad_Oem
             Set_Tlacitka()
 
         Catch ex As Exception
-
+            UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            Nacist()
         End Try
 
     End Sub
