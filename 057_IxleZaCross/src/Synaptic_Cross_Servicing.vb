@@ -184,7 +184,7 @@ Public Class Synaptic_Cross_Servicing
         Try
             ' Appending "" lets a DBNull cell be treated as blank. Blank values get a grey,
             ' centred placeholder instead.
-            If Trim(e.Row.Cells("Vyrobce").Value & "") = "" Then
+            If e.Row.Band.Columns.Exists("Vyrobce") AndAlso Trim(e.Row.Cells("Vyrobce").Value & "") = "" Then
                 e.Row.Cells("Vyrobce").Value = "<---<není>--->"
                 e.Row.Cells("Vyrobce").Appearance.ForeColor = System.Drawing.Color.Gray
                 e.Row.Cells("Vyrobce").Appearance.TextHAlign = Infragistics.Win.HAlign.Center
@@ -199,7 +199,7 @@ Public Class Synaptic_Cross_Servicing
 
             ' TypVyrobce colours the row: 1 is blue, 2 is green. Anything else, including blank
             ' (Val gives 0), is black.
-            Select Case Val(e.Row.Cells("TypVyrobce").Value & "")
+            Select Case If(e.Row.Band.Columns.Exists("TypVyrobce"), Val(e.Row.Cells("TypVyrobce").Value & ""), 0)
                 Case 1 : e.Row.Appearance.ForeColor = Color.RoyalBlue
                 Case 2 : e.Row.Appearance.ForeColor = Color.Green
                 Case Else : e.Row.Appearance.ForeColor = Color.Black
@@ -300,11 +300,12 @@ Public Class Synaptic_Cross_Servicing
     'Přidání servicingu
     Sub Add()
         Try
-            Dim frm As New AddServicingTyp
-            frm.iIDDil = iKartaID
-            frm.iTypDilu = Me.p_TypCisla
-            ' The grid is reloaded only when the dialog confirms.
-            If frm.ShowDialog() = DialogResult.OK Then Me.Nacist()
+            Using frm As New AddServicingTyp
+                frm.iIDDil = iKartaID
+                frm.iTypDilu = Me.p_TypCisla
+                ' The grid is reloaded only when the dialog confirms.
+                If frm.ShowDialog() = DialogResult.OK Then Me.Nacist()
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -337,6 +338,7 @@ Public Class Synaptic_Cross_Servicing
             If Ixleza.Controls.UI.MsgboxTranslated("Přejete si odstranit ze servicingu vybraná čísla?", MsgBoxStyle.YesNo, Nothing, "") = MsgBoxResult.Yes Then
                 RS = New ADODB.Recordset
                 For i As Integer = 0 To Me.Grd.Selected.Rows.Count - 1
+                    If Me.Grd.Selected.Rows(i).Band.Index = 0 Then Continue For
                     ' One DELETE is run per selected row, keyed by its Cross_Rozklady ID. The
                     ' cursor type and lock type are 2 and 3 (dynamic cursor, optimistic lock).
                     RS.Open("DELETE CROSS_Rozklady where ID=" & CInt(Me.Grd.Selected.Rows(i).Cells("ID_Rozklad").Value), CurrentConnection.mdCurrent.ADO, 2, 3)
@@ -348,6 +350,8 @@ Public Class Synaptic_Cross_Servicing
             End If
 
         Catch ex As Exception
+            ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Me.Nacist()
         End Try
     End Sub
 
