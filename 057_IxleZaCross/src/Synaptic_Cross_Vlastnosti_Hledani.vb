@@ -201,13 +201,13 @@ Public Class Synaptic_Cross_Vlastnosti_Hledani
             If CboVlastnost_1.SelectedItem.DataValue <> -1 Then
                 If NUMERIC_IsNumber(TxtHodnota_1.Text) Then
                     ' Numeric values search a closed range: value 10 with tolerance 0.5 keeps HC
-                    ' between 9.5 and 10.5 inclusive. Format writes the bounds into the SQL as
-                    ' text, so its format string decides the literal the server compares against.
+                    ' between 9.5 and 10.5 inclusive. The bounds are written into the SQL as
+                    ' invariant-culture text, so the server gets a plain numeric literal.
                     Dim VK As Double = Database.cSysnum(TxtHodnota_1.Text) - nmTolerance_1.Value
                     Dim VH As Double = Database.cSysnum(TxtHodnota_1.Text) + nmTolerance_1.Value
                     SQL = "SELECT * from (" & SQL & ") DTBL1  " & "WHERE  IDV_1=" & CboVlastnost_1.SelectedItem.DataValue & " AND  " & _
-                             "       HC_1>=" & Format(VK, "#0,00") & " AND " & _
-                             "       HC_1<=" & Format(VH, "#0,00")
+                             "       HC_1>=" & VK.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND " & _
+                             "       HC_1<=" & VH.ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                 Else
                     ' Text values go into LIKE unchanged apart from doubled quotes. % and _ typed
@@ -225,8 +225,8 @@ Public Class Synaptic_Cross_Vlastnosti_Hledani
                     Dim VK As Double = Database.cSysnum(TxtHodnota_2.Text) - nmTolerance_2.Value
                     Dim VH As Double = Database.cSysnum(TxtHodnota_2.Text) + nmTolerance_2.Value
                     SQL = "SELECT * from (" & SQL & ") DTBL2  " & "WHERE  IDV_2=" & CboVlastnost_2.SelectedItem.DataValue & " AND  " & _
-                             "       HC_2>=" & Format(VK, "#0,00") & " AND " & _
-                             "       HC_2<=" & Format(VH, "#0,00")
+                             "       HC_2>=" & VK.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND " & _
+                             "       HC_2<=" & VH.ToString(System.Globalization.CultureInfo.InvariantCulture)
                 Else
                     SQL = "SELECT * from (" & SQL & ") DTBL2 " & "WHERE  IDV_2=" & CboVlastnost_2.SelectedItem.DataValue & " AND  " & _
                           "       HT_2 like '" & Replace(TxtHodnota_2.Text, "'", "''") & "' "
@@ -240,8 +240,8 @@ Public Class Synaptic_Cross_Vlastnosti_Hledani
                     Dim VK As Double = Database.cSysnum(TxtHodnota_3.Text) - nmTolerance_3.Value
                     Dim VH As Double = Database.cSysnum(TxtHodnota_3.Text) + nmTolerance_3.Value
                     SQL = "SELECT * from (" & SQL & ") DTBL3  " & "WHERE  IDV_3=" & CboVlastnost_3.SelectedItem.DataValue & " AND  " & _
-                             "       HC_3>=" & Format(VK, "#0,00") & " AND " & _
-                             "       HC_3<=" & Format(VH, "#0,00")
+                             "       HC_3>=" & VK.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND " & _
+                             "       HC_3<=" & VH.ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                 Else
                     SQL = "SELECT * from (" & SQL & ") DTBL3 " & "WHERE  IDV_3=" & CboVlastnost_3.SelectedItem.DataValue & " AND  " & _
@@ -256,8 +256,8 @@ Public Class Synaptic_Cross_Vlastnosti_Hledani
                     Dim VK As Double = Database.cSysnum(TxtHodnota_4.Text) - nmTolerance_4.Value
                     Dim VH As Double = Database.cSysnum(TxtHodnota_4.Text) + nmTolerance_4.Value
                     SQL = "SELECT * from (" & SQL & ") DTBL4  " & "WHERE  IDV_4=" & CboVlastnost_4.SelectedItem.DataValue & " AND  " & _
-                             "       HC_4>=" & Format(VK, "#0,00") & " AND " & _
-                             "       HC_4<=" & Format(VH, "#0,00")
+                             "       HC_4>=" & VK.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND " & _
+                             "       HC_4<=" & VH.ToString(System.Globalization.CultureInfo.InvariantCulture)
                 Else
                     SQL = "SELECT * from (" & SQL & ") DTBL4 " & "WHERE  IDV_4=" & CboVlastnost_4.SelectedItem.DataValue & " AND  " & _
                           "       HT_4 like '" & Replace(TxtHodnota_4.Text, "'", "''") & "' "
@@ -273,8 +273,8 @@ Public Class Synaptic_Cross_Vlastnosti_Hledani
 
 
                     SQL = "SELECT * from (" & SQL & ") DTBL5  " & "WHERE  IDV_5=" & CboVlastnost_5.SelectedItem.DataValue & " AND  " & _
-                             "       HC_5>=" & Format(VK, "#0,00") & " AND " & _
-                             "       HC_5<=" & Format(VH, "#0,00")
+                             "       HC_5>=" & VK.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND " & _
+                             "       HC_5<=" & VH.ToString(System.Globalization.CultureInfo.InvariantCulture)
                 Else
                     SQL = "SELECT * from (" & SQL & ") DTBL5 " & "WHERE  IDV_5=" & CboVlastnost_5.SelectedItem.DataValue & " AND  " & _
                           "       HT_5 like '" & Replace(TxtHodnota_5.Text, "'", "''") & "' "
