@@ -124,7 +124,11 @@ Partial Public Class ctlCross
                 End If
             End If
         End If
-        bgtest.Dispose()
+    End Sub
+
+    Private Sub ctlCross_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        ' No worker exists until the first search.
+        If bgtest IsNot Nothing Then bgtest.Dispose()
     End Sub
 
 End Class
