@@ -43,6 +43,7 @@ Partial Public Class ctlCross
                     vStringOEStartWithContaining = txtHledani.Text & "%"
             End Select
 
+            Dim vStringNazev As String = vStringOEStartWith.Replace("'", "''")
             'prohozeni možností
             vStringOEStartWith = vStringOEStartWith.Replace(" ", "").Replace(".", "").Replace("-", "").Replace("/", "").Replace("'", "''")
             vStringOEStartWithContaining = vStringOEStartWithContaining.Replace(" ", "").Replace("'", "''")
@@ -84,9 +85,9 @@ Partial Public Class ctlCross
                         Case 1
                             cSql = "SELECT * FROM (" & cSql & ") DTBL WHERE OEM_Cislo like '" & vStringOEStartWith & "' OR OEM_Cislo_EX1 Like '" & vStringOEStartWith & "' OR OEM_Cislo Like '" & vStringOEStartWithContaining & "' OR OEM_Cislo_EX1 Like '" & vStringOEStartWithContaining & "' "
                         Case 3
-                            cSql = "SELECT * FROM (" & cSql & ") DTBL WHERE NazevOem like '" & vStringOEStartWith & "'  "
+                            cSql = "SELECT * FROM (" & cSql & ") DTBL WHERE NazevOem like '" & vStringNazev & "'  "
                         Case 5
-                            cSql = "SELECT * FROM (" & cSql & ") DTBL WHERE Vyrobce like '" & vStringOEStartWith & "'  "
+                            cSql = "SELECT * FROM (" & cSql & ") DTBL WHERE Vyrobce like '" & vStringNazev & "'  "
                     End Select
                     'provedeni filtru
                     If iFilterSetting.Enabled Then
@@ -174,10 +175,10 @@ Partial Public Class ctlCross
                             cSql = "SELECT * FROM (" & cSql & ") DTBL WHERE Kod_Zbozi like '" & vStringOEStartWith & "'  OR Kod_Zbozi like '" & vStringOEStartWithContaining & "' "
                         Case 4
                             'Podle nazvu skupiny
-                            cSql = "SELECT * FROM (" & cSql & ") DTBL WHERE NazevSkupina like '" & vStringOEStartWith & "'  "
+                            cSql = "SELECT * FROM (" & cSql & ") DTBL WHERE NazevSkupina like '" & vStringNazev & "'  "
                         Case 8
                             'Podle vyrobce,znacek
-                            cSql = "SELECT * FROM (" & cSql & ") DTBL WHERE ZnackaSkupina like '" & vStringOEStartWith & "'  "
+                            cSql = "SELECT * FROM (" & cSql & ") DTBL WHERE ZnackaSkupina like '" & vStringNazev & "'  "
                     End Select
                     'provedeni filtru
                     If iFilterSetting.Enabled Then
