@@ -78,12 +78,13 @@ Partial Public Class ctlCross
                     SetNazevSkupina()
                     If chkAutoRefresh.Checked = True Then Hledat()
                 Case "Filtr"
-                    Dim Filtr As New frmFiltrOE(iFilterSetting)
-                    ' The search reruns only when the filter dialog closes with OK. Cancelling
-                    ' leaves the current results as they are.
-                    If Filtr.ShowDialog = Windows.Forms.DialogResult.OK Then
-                        Hledat()
-                    End If
+                    Using Filtr As New frmFiltrOE(iFilterSetting)
+                        ' The search reruns only when the filter dialog closes with OK. Cancelling
+                        ' leaves the current results as they are.
+                        If Filtr.ShowDialog = Windows.Forms.DialogResult.OK Then
+                            Hledat()
+                        End If
+                    End Using
             End Select
         Catch ex As Exception
             ' Any error from a tool ends the handler here. Later steps of that tool, such as the
@@ -143,9 +144,11 @@ Partial Public Class ctlCross
                     ' parameter always has a value.
                     iSqlcommand.Parameters.AddWithValue("@Nazev", If(NazevText, String.Empty))
                     iSqlcommand.Parameters.AddWithValue("@ID", grd.Selected.Rows(a).Cells("ID_Oem").Value)
-                    iSqlcommand.ExecuteNonQuery()
-
-                    Database.Close(iSqlcommand)
+                    Try
+                        iSqlcommand.ExecuteNonQuery()
+                    Finally
+                        Database.Close(iSqlcommand)
+                    End Try
                 End If
             Next
         Catch ex As Exception
@@ -234,14 +237,12 @@ Partial Public Class ctlCross
                     UltraToolbarsManager1.Tools.Item("DeleteOE").SharedProps.Enabled = True
 
                     UltraToolbarsManager1.Tools.Item("SetNazev").SharedProps.Enabled = True
-                    UltraToolbarsManager1.Tools.Item("SetNazevSkupina").SharedProps.Enabled = True
                     UltraToolbarsManager1.Tools.Item("SetVyrobce").SharedProps.Enabled = True
                     UltraToolbarsManager1.Tools.Item("Info").SharedProps.Enabled = True
                 Else
                     UltraToolbarsManager1.Tools.Item("OpenOE").SharedProps.Enabled = False
                     UltraToolbarsManager1.Tools.Item("DeleteOE").SharedProps.Enabled = False
                     UltraToolbarsManager1.Tools.Item("SetNazev").SharedProps.Enabled = False
-                    UltraToolbarsManager1.Tools.Item("SetNazevSkupina").SharedProps.Enabled = False
                     UltraToolbarsManager1.Tools.Item("SetVyrobce").SharedProps.Enabled = False
                     UltraToolbarsManager1.Tools.Item("Info").SharedProps.Enabled = False
                 End If
@@ -249,9 +250,11 @@ Partial Public Class ctlCross
                 If Val(grd.Selected.Rows(0).Cells("ID_Skupina").Value & "") > 0 Then
                     UltraToolbarsManager1.Tools.Item("OpenGroup").SharedProps.Enabled = True
                     UltraToolbarsManager1.Tools.Item("DeleteGroup").SharedProps.Enabled = True
+                    UltraToolbarsManager1.Tools.Item("SetNazevSkupina").SharedProps.Enabled = True
                 Else
                     UltraToolbarsManager1.Tools.Item("OpenGroup").SharedProps.Enabled = False
                     UltraToolbarsManager1.Tools.Item("DeleteGroup").SharedProps.Enabled = False
+                    UltraToolbarsManager1.Tools.Item("SetNazevSkupina").SharedProps.Enabled = False
                 End If
 
                 If Val(grd.Selected.Rows(0).Cells("ID_Connection").Value & "") > 0 Then
@@ -352,7 +355,7 @@ Partial Public Class ctlCross
                 End If
             ElseIf grd.Selected.Rows.Count > 1 Then
                 CtlCrossSearchInterfaceParts1.Nacist(ctlCrossSearchInterfaceParts.crs_TypKarty.crs_Vyrobce, -1)
-                CtlCrossSearchInterfaceParts2.Nacist(ctlCrossSearchInterfaceParts.crs_TypKarty.crs_Vyrobce, -1)
+                CtlCrossSearchInterfaceParts2.Nacist(ctlCrossSearchInterfaceParts.crs_TypKarty.crs_Vlastni, -1)
                 Synaptic_Cross_Replacing1.Nacist_Oem(-1)
             End If
         Catch ex As Exception
