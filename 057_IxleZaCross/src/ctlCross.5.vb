@@ -146,6 +146,7 @@ Partial Public Class ctlCross
                 If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Call Me.Hledat()
                 End If
+                frm.Dispose()
 
             Case "znacky"
 
