@@ -275,7 +275,7 @@ Public Class ctlCrossSearchInterface
                 Case "Edit"
 
                     ' Edit opens the OEM record by ID, not the connection. With no row selected,
-                    ' the index throws and the empty Catch ends the click without a message.
+                    ' the index throws and the Catch reports the error to the user.
                     Prevodniky.Cross.GetNew.Open(Val(Grd.Selected.Rows(0).Cells("ID").Value))
 
 
@@ -299,6 +299,8 @@ Public Class ctlCrossSearchInterface
             End Select
 
         Catch ex As Exception
+
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
 
         End Try
 
