@@ -194,7 +194,7 @@ Public Class ctlCrossSearchInterfaceParts
 
     Private Sub Grd_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles Grd.InitializeLayout
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
-        e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.SingleAutoDrag
+        e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.ExtendedAutoDrag
         e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
         e.Layout.Bands(0).ColHeadersVisible = False
         e.Layout.Bands(1).ColHeadersVisible = False
@@ -273,7 +273,7 @@ Public Class ctlCrossSearchInterfaceParts
                 Exit Sub
             End If
         End If
-        If Grd.Selected.Rows.Count = 0 Then
+        If Grd.Selected.Rows.Count = 0 OrElse Grd.Selected.Rows(0).Band.Index <> 0 Then
             Exit Sub
         End If
 
