@@ -5,6 +5,7 @@ Imports Core
 Imports Ixleza.Controls
 Public Class dr_Nazev
     Private Items As New Selected_Numbers
+    Private Ulozeno As Boolean
 
 
     Public Sub Nacist(ByVal cItems As Selected_Numbers)
@@ -26,6 +27,8 @@ Public Class dr_Nazev
     End Sub
 
     Private Sub Ulozit()
+
+        Ulozeno = False
 
         Try
 
@@ -64,9 +67,10 @@ Public Class dr_Nazev
             End If
 
             rst1 = Nothing
+            Ulozeno = True
         Catch ex As Exception
-            ' Any failure is only shown to the user. BtnOK_Click still closes the form afterwards.
-            UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            ' Any failure is shown to the user, and BtnOK_Click keeps the form open.
+            UI.MsgboxTranslated(ex.Message, MsgBoxStyle.OkOnly, Nothing, "")
         End Try
 
     End Sub
@@ -74,6 +78,7 @@ Public Class dr_Nazev
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         Ulozit()
+        If Not Ulozeno Then Exit Sub
         Me.Close()
     End Sub
 
