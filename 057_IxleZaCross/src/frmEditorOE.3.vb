@@ -158,7 +158,7 @@ Partial Public Class frmEditorOE
         If isRightGridClear = True Then
             ' bylo vyčištěno celé druhé seznamu zboží
             ' vložíme tolik volných řádků, kolik je položek v prvním seznamu zboží
-            For a = 1 To (GrdLeft.Rows.Count + 1)
+            For a = 1 To GrdLeft.Rows.Count
                 ' vložení volného řádku na 0. pozici do dataSetu
                 GrdRight.iDataSet.Tables(0).Rows.InsertAt(getClearRowRightRetezce("Doprava"), 0)
             Next
@@ -167,7 +167,7 @@ Partial Public Class frmEditorOE
         If isLeftGridClear = True Then
             ' bylo vyčištěno celé první seznamu zboží
             ' vložíme tolik volných řádků, kolik je položek ve druhém seznamu zboží
-            For b = 1 To (GrdRight.Rows.Count + 1)
+            For b = 1 To GrdRight.Rows.Count
                 ' vložení volného řádku na 0. pozici do dataSetu
                 GrdLeft.iDataSet.Tables(0).Rows.InsertAt(getClearRowLeftRetezce("Doleva"), 0)
             Next
@@ -191,9 +191,9 @@ Partial Public Class frmEditorOE
                     If prvniRadek.IsFilteredOut Then Continue For
                     For Each druhyRadek In GrdLeft.Rows
                         If druhyRadek.IsFilteredOut Then Continue For
-                        ' Left rows with a DBNull OEM number or manufacturer are never marked as
-                        ' equal. A match needs both OEM_Cislo and Vyrobce to be equal.
-                        If Not IsDBNull(druhyRadek.Cells("OEM_Cislo").Value) And Not IsDBNull(druhyRadek.Cells("Vyrobce").Value) Then
+                        ' Rows with a DBNull OEM number or manufacturer, in either grid, are never
+                        ' marked as equal. A match needs both OEM_Cislo and Vyrobce to be equal.
+                        If Not IsDBNull(druhyRadek.Cells("OEM_Cislo").Value) And Not IsDBNull(druhyRadek.Cells("Vyrobce").Value) And Not IsDBNull(prvniRadek.Cells("OEM_Cislo").Value) And Not IsDBNull(prvniRadek.Cells("Vyrobce").Value) Then
                             If (prvniRadek.Cells("OEM_Cislo").Value = druhyRadek.Cells("OEM_Cislo").Value) And (prvniRadek.Cells("Vyrobce").Value = druhyRadek.Cells("Vyrobce").Value) Then
 
                                 ' v obou gridech jsou stejné položky
