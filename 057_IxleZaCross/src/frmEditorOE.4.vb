@@ -339,11 +339,11 @@ Partial Public Class frmEditorOE
             ' It changes only the row whose ID was just returned by NewID.
             cmdPom.CommandText = "UPDATE CROSS_Connection SET ID_Oem=" & IDOem & ", ID_Produkt=" & IDSkupina & " WHERE ID= " & ID_Cross_Konection
             cmdPom.ExecuteNonQuery()
-
-            NETCore.Database.Close(cmdPom)
         Catch ex As Exception
             ' The error is reported and swallowed, so callers never see that this write failed.
             Ixleza.Controls.UI.MsgboxTranslated("Chyba v : " & System.Reflection.MethodBase.GetCurrentMethod.ToString & " " & ex.ToString, MsgBoxStyle.Exclamation)
+        Finally
+            NETCore.Database.Close(cmdPom)
         End Try
     End Sub
 
