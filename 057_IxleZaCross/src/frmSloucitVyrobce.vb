@@ -148,13 +148,10 @@ Public Class frmSloucitVyrobce
 
             ' No row gives Nothing, so Val of "" yields 0.
             GetNewOEM = CInt(Val(cmd.ExecuteScalar & ""))
-            ' -1 means no matching record, as it does on error.
+            ' -1 means no matching record.
             If GetNewOEM = 0 Then GetNewOEM = -1
 
             Return GetNewOEM
-        Catch ex As Exception
-            Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
-            Return -1
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
