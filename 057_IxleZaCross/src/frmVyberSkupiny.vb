@@ -54,12 +54,12 @@ Public Class frmVyberSkupiny
 
         Dim ListCommand1 As New SqlCommand(ListPriloh1, NETCore.Database.Connection)
         ListCommand1.Parameters.AddWithValue("@ID", FindNumber)
-        Dim reader3 As SqlDataReader
-        reader3 = ListCommand1.ExecuteReader()
-        If reader3.Read Then
-            ' Appending "" turns DBNull into an empty string before Trim.
-            Me.InfoSkupina = New String() {Trim(reader3("Kod_Zbozi") & ""), Trim(reader3("TecDoc_BrandName") & ""), Trim(reader3("Nazev") & ""), Trim(reader3("Sortiment") & "")}
-        End If
+        Using reader3 As SqlDataReader = ListCommand1.ExecuteReader(CommandBehavior.CloseConnection)
+            If reader3.Read Then
+                ' Appending "" turns DBNull into an empty string before Trim.
+                Me.InfoSkupina = New String() {Trim(reader3("Kod_Zbozi") & ""), Trim(reader3("TecDoc_BrandName") & ""), Trim(reader3("Nazev") & ""), Trim(reader3("Sortiment") & "")}
+            End If
+        End Using
     End Sub
     Public Function Nacti(ByVal FindNumber As String, ByVal Metod As Core.Enums.MetodaHledani, ByVal Dest As Core.NETCore.Produkty.Enums.FindOptions) As Integer
         Try
