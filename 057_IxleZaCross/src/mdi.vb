@@ -78,14 +78,16 @@ Module mdi
             End If
             ' An existing product's ID is returned whatever VytvoritKdyzNeni says; that flag only
             ' stops creation.
-            Return Val(rbl.Fields("ID").Value)
+            Dim IDNalezene As Integer = Val(rbl.Fields("ID").Value)
+            rbl.Close()
+            Return IDNalezene
         End If
+        rbl.Close()
         ' When creation is off, a number that was not found returns -1, the same value as an empty
         ' number.
         If VytvoritKdyzNeni = False Then
             Return -1
         End If
-        rbl.Close()
 
         'pokud neexistuje pak, jestli uz existuje jinambe
         rbl.Open("SELECT * from SKLAD_Produkty where ID=" & Core.NETCore.Database.NewID("SKLAD_Produkty"), ADO, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
@@ -117,7 +119,9 @@ Module mdi
         End If
 
         'vraceni vysledku
-        Return Val(rbl.Fields("ID").Value)
+        Dim IDNove As Integer = Val(rbl.Fields("ID").Value)
+        rbl.Close()
+        Return IDNove
     End Function
 
     '-----------------------------------------------------------------------------------------
@@ -150,14 +154,16 @@ Module mdi
                 rbl.Fields("ID_Nazev").Value = Save_Nazev(cNazev, IDImport)
                 rbl.Update()
             End If
-            Return Val(rbl.Fields("ID").Value)
+            IDControl = Val(rbl.Fields("ID").Value)
+            rbl.Close()
+            Return IDControl
         End If
+
+        rbl.Close()
 
         If VytvoritKdyzNeni = False Then
             Return -1
         End If
-
-        rbl.Close()
 
         'pokud neexistuje pak, jestli uz existuje jinambe
         IDControl = Core.NETCore.Database.NewID("CROSS_Oem")
@@ -190,7 +196,9 @@ Module mdi
         'overeni jestli uz tento zaznam neni zadan
         rbl.Open("SELECT * from CROSS_Connection where ID_Produkt=" & cVlastniID & " AND ID_Oem=" & cOemID, ADO, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         If rbl.EOF = False Then
-            Return Val(rbl.Fields("ID").Value)
+            Dim IDNalezene As Integer = Val(rbl.Fields("ID").Value)
+            rbl.Close()
+            Return IDNalezene
         End If
         rbl.Close()
 
@@ -202,7 +210,9 @@ Module mdi
         rbl.Update()
 
         'vraceni vysledku
-        Return Val(rbl.Fields("ID").Value)
+        Dim IDNove As Integer = Val(rbl.Fields("ID").Value)
+        rbl.Close()
+        Return IDNove
     End Function
 
     '-----------------------------------------------------------------------------------------
@@ -246,8 +256,11 @@ Module mdi
         'overeni jestli uz tento zaznam neni zadan
         rbl.Open("SELECT * from CROSS_Vyrobci where Nazev like '" & Replace(cVyrobce, "'", "''") & "'", ADO, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         If rbl.EOF = False Then
-            Return Val(rbl.Fields("ID").Value)
+            Dim IDVyrobce As Integer = Val(rbl.Fields("ID").Value)
+            rbl.Close()
+            Return IDVyrobce
         End If
+        rbl.Close()
 
         'vyrobce je pouze ve ciselniku, nikdy se nedoplnuje, existuje pevny Cross Code
         Return -1
@@ -270,8 +283,11 @@ Module mdi
         If rbl.EOF = False Then
             ' A row with an empty ID_Typ yields 0, which is none of the crs_TypVyrobce values; a
             ' missing maker yields crs_Neurcene (3).
-            Return Val(rbl.Fields("ID_Typ").Value & "")
+            Dim Typ As Integer = Val(rbl.Fields("ID_Typ").Value & "")
+            rbl.Close()
+            Return Typ
         End If
+        rbl.Close()
         Return crs_TypVyrobce.crs_Neurcene
     End Function
 
