@@ -4,6 +4,7 @@ Public Class FilePreview
 
     Private iIDFile As Integer = -1
     Private iIDTyp As Core.IO.Files.Enums.ObjectTypes = Files.Enums.ObjectTypes.File
+    Private imgStream As System.IO.Stream = Nothing
 
     Public Sub Nacist(ByVal IDFile As Integer, ByVal Typ As Files.Enums.ObjectTypes)
         ' Asking again for the file already shown does nothing. Non-file types reset the ID to -1,
@@ -150,6 +151,7 @@ Public Class FilePreview
             WebBrowser1.Navigate(newPath)
         Else
             Me.ShowNoAvail()
+            Exit Sub
         End If
         WebBrowser1.Visible = True
         ImgPicture.Visible = False
@@ -176,10 +178,16 @@ Public Class FilePreview
 
         Dim fi As New Files.File.sFileInfo(iIDFile)
         If Not fi.Encrypted Then
-            ImgPicture.Image = Image.FromStream(file.LoadStream(iIDFile))
+            Dim oldImage As Image = ImgPicture.Image
+            Dim oldStream As System.IO.Stream = Me.imgStream
+            Me.imgStream = file.LoadStream(iIDFile)
+            ImgPicture.Image = Image.FromStream(Me.imgStream)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
+            If oldStream IsNot Nothing Then oldStream.Dispose()
             file.Export(iIDFile, TempFilePath(fi.F_Nazev & fi.F_Pripona), "")
         Else
             Me.ShowNoAvail()
+            Exit Sub
         End If
         WebBrowser1.Visible = False
         ImgPicture.Visible = True
