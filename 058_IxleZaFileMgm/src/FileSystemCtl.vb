@@ -73,6 +73,7 @@ Public Class FileSystemCtl
         ' The root folder record is created with parent -1 before recursing, so its ID can serve
         ' as the parent of the first level of subfolders.
         Dim NewFolderID As Integer = Core.IO.Folders.Folder.AddNew(FoldrInfo.Name, -1)
+        ImportFiles(FoldrInfo.FullName, NewFolderID)
         ImportSubfolders(FoldrInfo.FullName, NewFolderID)
     End Sub
 
@@ -126,8 +127,9 @@ Public Class FileSystemCtl
     End Sub
 
     Private Sub FileSystem_FileReadProgress(Max As Long, Val As Long) Handles FileSystem.FileReadProgress
-        ' CInt raises OverflowException when Max or Val exceeds Integer.MaxValue.
-        Core.NETCore.UserInterface.MainForm.GetNew().RaiseProgress(CInt(Max), CInt(Val), "Čtení souboru")
+        ' Max and Val are scaled down together so both fit in an Integer for CInt.
+        Dim Scale As Long = Max \ Integer.MaxValue + 1
+        Core.NETCore.UserInterface.MainForm.GetNew().RaiseProgress(CInt(Max \ Scale), CInt(Val \ Scale), "Čtení souboru")
     End Sub
 
     Private Sub FileSystem_FileReadStart() Handles FileSystem.FileReadStart
