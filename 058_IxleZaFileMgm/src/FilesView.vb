@@ -70,6 +70,7 @@ Public Class FilesView
     ''' Nacteni vyhledaneho textu
     ''' </summary>
     Private Shadows Sub Nacist()
+        Dim rs As New ADODB.Recordset
         Try
             ' Clears the preview before the list is rebuilt.
             RaiseEvent OpenFileView(-1)
@@ -81,7 +82,6 @@ Public Class FilesView
             LstFiles.Groups.Add("SLOZKA_" & Replace(iIDSlozka, "-", "_"), "Obsah složky : " & Core.IO.Folders.UI.FolderName(iIDSlozka))
             LstFiles.Groups.Add("SOUBOR_" & Replace(iIDSlozka, "-", "_"), "Soubory ve složce : " & Core.IO.Folders.UI.FolderName(iIDSlozka))
 
-            Dim rs As New ADODB.Recordset
             If iIDSlozka > 0 Then
                 rs.Open("SELECT ID, 1 as Typ ,Encrypted, F_Nazev as Nazev,F_Pripona as Popis,convert(nchar(15),F_Velikost) as Velikost  FROM FILES WHERE isnull(AttachDocType,-1)=-1 and isnull(Deleted,0)=0 AND ID_Folder=" & iIDSlozka & " ", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
@@ -186,7 +186,7 @@ Public Class FilesView
                 Lv = LstFiles.Items.Add(rs.Fields("ID").Value, Trim(rs.Fields("Nazev").Value & ""))
                 Lv.Group = LstFiles.Groups("SLOZKA_" & Replace(iIDSlozka, "-", "_"))
                 If Trim(rs.Fields("Popis").Value & "") <> "" Then
-                    Lv.SubItems("Popis").Value = CType(FileTypes.Item(Trim(rs.Fields("Popis").Value & "")), Core.IO.Files.FileTypeInfo.FileType).Popis
+                    Lv.SubItems("Popis").Value = Trim(rs.Fields("Popis").Value & "")
                 Else
                     Lv.SubItems("Popis").Value = "Soubor " & rs.Fields("Popis").Value
                 End If
@@ -207,6 +207,7 @@ Public Class FilesView
         Catch ex As Exception
             ' Items added before the error stay in the list.
             MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+            If rs IsNot Nothing AndAlso (rs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then rs.Close()
         End Try
         ' Placed after the Try block so it runs after both a successful load and an error.
         Core.NETCore.UserInterface.MainForm.GetNew().RaiseProgress()
@@ -510,7 +511,7 @@ Public Class FilesView
                 Me.FileSystem.Export(Info.ID, SaveFileDialog1.FileName, "")
 
             End If
-            Init()
+            Nacist()
         End If
     End Sub
     Private Sub Rename()
