@@ -201,14 +201,15 @@ Public Class FoldersView
   End Function
 
   ''' <summary>
-  ''' With no selection, NewSelections has no item 0 and the indexer throws. The exception is caught
-  ''' here so it does not reach the user.
+  ''' With no selection, NewSelections has no item 0, so no folder is raised. Other errors are
+  ''' reported through the error handler.
   ''' </summary>
   Private Sub UltraTree1_AfterSelect(ByVal sender As Object, ByVal e As SelectEventArgs) Handles UltraTree1.AfterSelect
     Try
       SetTlacitka()
-      RaiseEvent FolderSelect(e.NewSelections(0).Key)
+      If e.NewSelections.Count > 0 Then RaiseEvent FolderSelect(e.NewSelections(0).Key)
     Catch ex As Exception
+      Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
     End Try
   End Sub
 
@@ -516,8 +517,11 @@ Public Class FoldersView
   End Sub
 
   Private Sub UltraTree1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles UltraTree1.DragDrop
-    Dim Node1 As UltraTreeNode
-    Dim Node2 As UltraTreeNode = CType(e.Data.GetData(GetType(UltraTreeNode)), UltraTreeNode)
+    Dim Node1 As UltraTreeNode = Nothing
+    Dim Dragged As Object = e.Data.GetData(UltraTree1.SelectedNodes.GetType())
+    If Dragged IsNot Nothing AndAlso Dragged.Count > 0 Then Node1 = Dragged(0)
+    Dim Node2 As UltraTreeNode = UltraTree1.GetNodeFromPoint(UltraTree1.PointToClient(New Point(e.X, e.Y)))
+    If Node1 Is Nothing OrElse Node2 Is Nothing OrElse Node1 Is Node2 Then Exit Sub
     Node1.Reposition(Node2, NodePosition.First)
   End Sub
 
