@@ -15,13 +15,6 @@ Public Class FrmSoubor
 
     Private Sub Nacist()
 
-        If Me.Modal = False Then
-            Me.MinimizeBox = True
-        Else
-            Me.MinimizeBox = False
-        End If
-
-
         Dim rs As ADODB.Recordset
         rs = New ADODB.Recordset
         rs.Open("SELECT * from FILES where ID=" & iIDFile & " ", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
@@ -109,22 +102,31 @@ Public Class FrmSoubor
         rs = New ADODB.Recordset
         rs.Open("SELECT * from FILES where ID=" & iIDFile & " ", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         ' If the row no longer exists, the dialog closes without saving anything.
-        If rs.EOF = False Then
-            With Me
-                rs.Fields("F_Nazev").Value = .TxtNazev.Text
-                If .ChkBackUp.Checked = True Then
-                    rs.Fields("Zalohy").Value = 1
-                Else
-                    rs.Fields("Zalohy").Value = 0
-                End If
-                rs.Fields("Zalohy_Pocet").Value = nm_PocetVerzi.Value
-            End With
-            rs.Update()
-        End If
+        Try
+            If rs.EOF = False Then
+                With Me
+                    rs.Fields("F_Nazev").Value = .TxtNazev.Text
+                    If .ChkBackUp.Checked = True Then
+                        rs.Fields("Zalohy").Value = 1
+                    Else
+                        rs.Fields("Zalohy").Value = 0
+                    End If
+                    rs.Fields("Zalohy_Pocet").Value = nm_PocetVerzi.Value
+                End With
+                rs.Update()
+            End If
+        Finally
+            If Not rs.EOF AndAlso rs.EditMode <> ADODB.EditModeEnum.adEditNone Then
+                rs.CancelUpdate()
+            End If
+            rs.Close()
+            rs = Nothing
+        End Try
 
-        rs.Close()
-        rs = Nothing
+    End Sub
 
+    Private Sub FrmSoubor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.MinimizeBox = Not Me.Modal
     End Sub
 
     Private Sub FrmSoubor_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
