@@ -231,7 +231,16 @@ Partial Public Class GetScan
         If ret.errstring = True Then
             Dim im As Drawing.Image = WiaScan.WiaScancl.ConvertAndCompressBitmap(bm, 75)
 
-            WiaScan.WiaScancl.SaveToPDF(im, document)
+            ' A page that cannot be added to the PDF is reported and counts as a failed scan.
+            Try
+                WiaScan.WiaScancl.SaveToPDF(im, document)
+            Catch ex As Exception
+                Ixleza.Controls.UI.MsgboxTranslated(ex.Message, MsgBoxStyle.Exclamation, Nothing, "")
+                Return False
+            Finally
+                If im IsNot Nothing Then im.Dispose()
+                bm.Dispose()
+            End Try
             Return True
         Else
             Return False
