@@ -72,7 +72,7 @@ Public Class PreviewPane
         Try
             ImageIcon.Image = sFT.Ikona_48_48.ToBitmap
         Catch ex As Exception
-
+            ImageIcon.Image = Nothing
         End Try
         Me.Label4.Text = sPI.F_Nazev
         Me.LblTyp.Text = "Popis : " & sFT.Popis
