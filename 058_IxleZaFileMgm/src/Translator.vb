@@ -460,10 +460,9 @@ Public Class Translator
                 ' before any text is replaced.
                 If TypeOf ctc Is Ixleza.Controls.ILabel Then CType(ctc, Ixleza.Controls.ILabel).Appearance.TextTrimming = CType(9, Infragistics.Win.TextTrimming)
                 If TypeOf ctc Is Ixleza.Controls.IStandardButton Then CType(ctc, Ixleza.Controls.IStandardButton).Appearance.TextTrimming = CType(9, Infragistics.Win.TextTrimming)
-                If Not ctc.Tag Is Nothing Then
+                If TypeOf ctc.Tag Is String Then
                     ' Tag is an Object, so Contains is resolved late-bound at run time. A tag that
-                    ' is not a string and has no Contains member raises an exception, which the
-                    ' surrounding Try swallows.
+                    ' is not a string is skipped.
                     If ctc.Tag.Contains("<LS:") Then
                         ' The tag must hold the marker with nothing before it;
                         ' LocalizedStringByKey reads the number from the start of what remains.
