@@ -177,24 +177,17 @@ Module WiaScan
         ''' close doc
         ''' </remarks>
         Public Shared Sub SaveToPDF(ByVal obrazforsave As Image, ByVal doc As iTextSharp.text.Document)
-            Try
+            Dim ms As New MemoryStream
+            obrazforsave.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
+            Dim jpg = iTextSharp.text.Image.GetInstance(ms.ToArray())
+            jpg.Alignment = 1
 
-
-                Dim ms As New MemoryStream
-                obrazforsave.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
-                Dim jpg = iTextSharp.text.Image.GetInstance(ms.ToArray())
-                jpg.Alignment = 1
-
-                ' Fits within the page less 10 points in each dimension, keeping aspect ratio; an
-                ' A4 page of 595 by 842 gives at most 585 by 832.
-                jpg.ScaleToFit(doc.PageSize.Width - 10, doc.PageSize.Height - 10)
-                ' Exceptions are swallowed, so a failed image is silently left out of the
-                ' document.
-                doc.Add(jpg)
-
-            Catch ex As Exception
-
-            End Try
+            ' Fits within the page less 10 points in each dimension, keeping aspect ratio; an
+            ' A4 page of 595 by 842 gives at most 585 by 832.
+            jpg.ScaleToFit(doc.PageSize.Width - 10, doc.PageSize.Height - 10)
+            ' Exceptions are passed on to the caller, so a failed image is not silently left out
+            ' of the document.
+            doc.Add(jpg)
         End Sub
         Private Shared Function Twain32_Acquire() As System.Drawing.Image
 
