@@ -169,8 +169,8 @@ Public Class Translator
                    If TypeOf (ctrl) Is Ixleza.Controls.ILabel Then DirectCast(ctrl, Ixleza.Controls.ILabel).Appearance.TextTrimming = Infragistics.Win.TextTrimming.EllipsisCharacter
                    If TypeOf (ctrl) Is Ixleza.Controls.IStandardButton Then DirectCast(ctrl, Ixleza.Controls.IStandardButton).Appearance.TextTrimming = Infragistics.Win.TextTrimming.EllipsisCharacter
                    ' Tag is an Object here and Contains is resolved at run time. A Tag that is
-                   ' not a String can raise an exception, and the Catch below handles it.
-                   If ctrl.Tag IsNot Nothing Then If ctrl.Tag.Contains("<LS:") Then ctrl.Text = Translator.LocalizedStringByKey(ctrl.Tag)
+                   ' not a String is skipped.
+                   If TypeOf ctrl.Tag Is String Then If ctrl.Tag.Contains("<LS:") Then ctrl.Text = Translator.LocalizedStringByKey(ctrl.Tag)
 
                    ' Child controls of a UserControl are never visited by this walk. Any other
                    ' control that has children is translated recursively, to any depth.
