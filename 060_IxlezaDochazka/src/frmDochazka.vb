@@ -81,7 +81,8 @@ Public Class frmDochazka
                        "            Den ," & _
                        "            DenTydneSlovy," & _
                        "            CASE WHEN DenTydne=" & 6 & " AND JeSvatek=0 THEN 'Sobota' WHEN DenTydne=" & 0 & " AND JeSvatek=0 THEN 'Neděle' WHEN JeSvatek=1 THEN NazevSvatku ELSE 'Pracovní den' END as TypDne " & _
-                       "FROM       (" & CMDLN & ") Kalendar "
+                       "FROM       (" & CMDLN & ") Kalendar " & _
+                       "ORDER BY   Den "
             CMDLN = CMDLNSub
             Dim DataSetTable As New DataSet
             Dim SQLadapter As New SqlClient.SqlDataAdapter(CMDLN, NETCore.Database.Connection)
