@@ -107,6 +107,7 @@ Public Class frmPlanDochazky
             Loaded = True
             Call Set_Tlacitka()
         Catch ex As Exception
+            Loaded = True
             Call Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
 
@@ -451,10 +452,10 @@ Public Class frmPlanDochazky
                 xx = Split(c.Column.Key, "__")
                 DenVMesici = Val(xx(1))
                 i = GetSmena(IDOsoba, DenVMesici, Mesic, Rok)
-                ' Only a positive shift ID is written into the cell. A value of zero or below,
-                ' including the -1 returned when no plan row exists, leaves the query's empty
-                ' string.
-                If i > 0 Then
+                ' Only a positive shift ID or -2 for vacation is written into the cell. Any other
+                ' value, including the -1 returned when no plan row exists, leaves the query's
+                ' empty string.
+                If i > 0 OrElse i = -2 Then
                     c.Value = i
                 End If
 
