@@ -5,6 +5,7 @@ Public Class AddZapisPolozkaSkupina
     Private iIDInventura As Integer = -1
     Private iIDPozice As Integer = -1
     Private AddNewMode As Boolean = False
+    Private bChybaUlozeni As Boolean = False
 
 
     Public Sub New(ByVal ID As Integer, ByVal IDInventura As Integer, ByVal IDPozice As Integer, ByVal AddNewMode As Boolean)
@@ -58,6 +59,7 @@ Public Class AddZapisPolozkaSkupina
                 End If
 
                 Me.TxtPoznamka.Text = Trim(rec("Poznamka") & "")
+                Me.txtSkladovaCena.Text = Trim(rec("Cena_MJ_Skladova") & "")
 
             End If
             rec.Close()
@@ -86,6 +88,7 @@ Public Class AddZapisPolozkaSkupina
     ''' </summary>
     Public Sub Ulozit()
         Dim c As New SqlClient.SqlCommand
+        bChybaUlozeni = False
         c.Connection = NETCore.Database.Connection
 
         Try
@@ -110,6 +113,7 @@ Public Class AddZapisPolozkaSkupina
 
 
         Catch ex As Exception
+            bChybaUlozeni = True
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod())
         Finally
             NETCore.Database.Close(c)
@@ -177,12 +181,14 @@ Public Class AddZapisPolozkaSkupina
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
+                    If bChybaUlozeni Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
             Case Windows.Forms.DialogResult.Retry
                 If ValidateForm() Then
                     Ulozit()
+                    If bChybaUlozeni Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
