@@ -27,7 +27,7 @@ Public Class Add_PolozkaMP_Cleneni
     End Sub
     Private Sub Nacist()
 
-        ' Any exception while loading is swallowed, so the form opens with its default values.
+        ' Any exception while loading is reported and saving is disabled, so the defaults shown are never stored.
         Try
             Dim rsM As New ADODB.Recordset
 
@@ -46,14 +46,16 @@ Public Class Add_PolozkaMP_Cleneni
                 nmCenaCelkem.Value = Core.NETCore.Database.cSysnum(rsM.Fields("Cena_Celkem").Value & "")
 
             Else
-                Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "")
+                Ixleza.Controls.UI.MsgboxTranslated("Záznam nebyl nalezen.", MsgBoxStyle.OkOnly, Nothing, "")
             End If
 
             rsM.Close()
             rsM = Nothing
 
         Catch ex As Exception
-
+            Ixleza.Controls.UI.MsgboxTranslated(ex.Message, MsgBoxStyle.Critical, Nothing, "")
+            BtnOK.Enabled = False
+            BtnRetry.Enabled = False
         End Try
     End Sub
     ''' <summary>
@@ -65,30 +67,34 @@ Public Class Add_PolozkaMP_Cleneni
         Dim rsM As New ADODB.Recordset
 
         rsM.Open("SELECT * from INVENTURA_MP where ID=" & iID, Core.CurrentConnection.mdCurrent.ADO, 2, 3, -1)
-        If Not rsM.EOF Then
-            rsM.Fields("ID_Inventura").Value = iIDInventura
-            rsM.Fields("ID_Produkt").Value = Polozka_Produkt1.IDPodprodukt
-            rsM.Fields("ID_Skupina").Value = Polozka_Produkt1.IDSkupina
-            ' The stock card is looked up for the chosen product in the warehouse of the current
-            ' session, not the one stored on the row.
-            rsM.Fields("ID_SkladKarta").Value = Core.NETCore.Warehouse.SkladoveKarty.Karta.GetID(Polozka_Produkt1.IDPodprodukt, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, False)
+        Try
+            If Not rsM.EOF Then
+                rsM.Fields("ID_Inventura").Value = iIDInventura
+                rsM.Fields("ID_Produkt").Value = Polozka_Produkt1.IDPodprodukt
+                rsM.Fields("ID_Skupina").Value = Polozka_Produkt1.IDSkupina
+                ' The stock card is looked up for the chosen product in the warehouse of the current
+                ' session, not the one stored on the row.
+                rsM.Fields("ID_SkladKarta").Value = Core.NETCore.Warehouse.SkladoveKarty.Karta.GetID(Polozka_Produkt1.IDPodprodukt, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, False)
 
-            rsM.Fields("Mnozstvi").Value = nmeManko.Value
-            rsM.Fields("Poznamka").Value = TxtPoznamka.Text
+                rsM.Fields("Mnozstvi").Value = nmeManko.Value
+                rsM.Fields("Poznamka").Value = TxtPoznamka.Text
 
-            rsM.Fields("Cena_MJ").Value = nmCenaMJ.Value
-            rsM.Fields("Cena_Celkem").Value = nmCenaCelkem.Value
+                rsM.Fields("Cena_MJ").Value = nmCenaMJ.Value
+                rsM.Fields("Cena_Celkem").Value = nmCenaCelkem.Value
 
-            ' ID_Prijemka is set to -1 only when the line is new. Existing lines keep their value.
-            If AddNewMode Then
-                rsM.Fields("ID_Prijemka").Value = -1
+                ' ID_Prijemka is set to -1 only when the line is new. Existing lines keep their value.
+                If AddNewMode Then
+                    rsM.Fields("ID_Prijemka").Value = -1
+                End If
+                rsM.Update()
+
             End If
-            rsM.Update()
 
-        End If
-
-        rsM.Close()
-        rsM = Nothing
+        Finally
+            If rsM.EditMode <> ADODB.EditModeEnum.adEditNone Then rsM.CancelUpdate()
+            rsM.Close()
+            rsM = Nothing
+        End Try
 
     End Sub
 
