@@ -29,15 +29,21 @@ Public Class EditPolozka
 
     Public Sub Ulozit()
         Dim rs As ADODB.Recordset = New ADODB.Recordset
-        rs.Open("SELECT * from INVENTURA_Polozky where ID=" & Val(Me.Tag), Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
-        If rs.EOF = False Then
-            rs.Fields("Mnozstvi_Skutecne").Value = Core.NETCore.Database.cSysnum(Nm_mnozstvi.Text)
-            ' The difference is actual minus recorded, e.g. 8 found against 10 recorded stores -2.
-            rs.Fields("Rozdil").Value = Core.NETCore.Database.cSysnum(Nm_mnozstvi.Text) - Core.NETCore.Database.cSysnum(Lbl_MJ_Skladem.Text)
-            rs.Update()
-        End If
-        rs.Close()
-        rs = Nothing
+        Try
+            rs.Open("SELECT * from INVENTURA_Polozky where ID=" & Val(Me.Tag), Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+            If rs.EOF = False Then
+                rs.Fields("Mnozstvi_Skutecne").Value = Core.NETCore.Database.cSysnum(Nm_mnozstvi.Text)
+                ' The difference is actual minus recorded, e.g. 8 found against 10 recorded stores -2.
+                rs.Fields("Rozdil").Value = Core.NETCore.Database.cSysnum(Nm_mnozstvi.Text) - Core.NETCore.Database.cSysnum(Lbl_MJ_Skladem.Text)
+                rs.Update()
+            End If
+        Finally
+            If rs.State = ADODB.ObjectStateEnum.adStateOpen Then
+                If rs.EditMode <> ADODB.EditModeEnum.adEditNone Then rs.CancelUpdate()
+                rs.Close()
+            End If
+            rs = Nothing
+        End Try
     End Sub
 
     Private Sub EditPolozka_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -69,8 +75,13 @@ Public Class EditPolozka
     End Sub
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
-        ' Ulozit has no Try, so a database error skips Close and leaves the dialog open.
-        Ulozit()
+        ' A failed save shows the error and leaves the dialog open.
+        Try
+            Ulozit()
+        Catch ex As Exception
+            Ixleza.Controls.UI.MsgboxTranslated(ex.Message, MsgBoxStyle.OkOnly, Nothing, "")
+            Exit Sub
+        End Try
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
