@@ -33,6 +33,7 @@ Public Class Inventura
     Private iIDSklad As Integer = -1
     Private iUzavreno As Boolean = False
     Private NaSkupinu As Boolean = False
+    Private UlozeniSelhalo As Boolean = False
 #End Region
 
     Public Sub NacistZamek()
@@ -118,6 +119,7 @@ Public Class Inventura
     Private Sub Ulozit()
         Dim Cmd As New SqlCommand
         Cmd.Connection = Database.Connection
+        UlozeniSelhalo = False
         Try
             Cmd.CommandText = "UPDATE		INVENTURA SET				" & _
                               "Nazev='" & Database.CorrectSQLString(Me.TxtNazev.Text, 150) & "', 					" & _
@@ -130,6 +132,7 @@ Public Class Inventura
                               "WHERE		ID=" & iID
             Cmd.ExecuteNonQuery()
         Catch ex As Exception
+            UlozeniSelhalo = True
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             Database.Close(Cmd)
@@ -148,6 +151,7 @@ Public Class Inventura
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
+                    If UlozeniSelhalo Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
