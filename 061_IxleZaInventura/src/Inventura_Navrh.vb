@@ -134,6 +134,8 @@ Public Class Inventura_Navrh
         If Setting.SettingForSkladProdukty.TypUmisteniVeSkladu(Warehouse.Sklady.IDHlavniSkladPodskladu(CboSklad.SelectedItem.DataValue)) = TypyUmisteniVeSkladu.NEDEFINOVANO Then
             chkOmezitPozici.Checked = False
             chkOmezitPozici.Enabled = False
+        Else
+            chkOmezitPozici.Enabled = True
         End If
         ' Structured position types are picked through the buttons, which store position IDs, and
         ' the text boxes only display the chosen names. Other types take a typed range instead.
@@ -363,8 +365,8 @@ Public Class Inventura_Navrh
                 ' ID_Podprodukt and ID_SkladKarta because no single card stands behind the row.
                 ' Mnozstvi is the sum over the cards. The price is the quantity-weighted average:
                 ' cards of 10 at 5.0 and 30 at 7.0 give (50+210)/40 = 6.25. If a group's
-                ' quantities cancel out, for example 5 and -5, the divisor is 0. SQL Server then
-                ' raises a divide-by-zero error and the remaining statements are not run.
+                ' quantities cancel out, for example 5 and -5, the divisor is 0 and the price is
+                ' stored as 0.
                 cmd.CommandText = "INSERT INTO INVENTURA_Sklad " & _
                            "           ( " & _
                            "                    ID, " & _
@@ -383,7 +385,7 @@ Public Class Inventura_Navrh
                            "-1, 				" & _
                            "sum(isnull(Mnozstvi,0.00)) as Mnozstvi, " & _
                            "GetDate(), " & _
-                           "sum(isnull(Mnozstvi,0.0) * isnull(FIFO_Cena,0.0))/SUM(isnull(Mnozstvi,0.0))  " & _
+                           "isnull(sum(isnull(Mnozstvi,0.0) * isnull(FIFO_Cena,0.0))/NULLIF(SUM(isnull(Mnozstvi,0.0)),0),0.0)  " & _
                            "FROM			(" & _
                            "SELECT		(SELECT isnull(MAX(ID),0) as ID FROM INVENTURA_Sklad) + radek.ROWID as ID, " & _
                            "			" & iID & " as ID_Inventura, 	" & _
@@ -464,7 +466,7 @@ Public Class Inventura_Navrh
                                  "-1, 				" & _
                                 "			sum(isnull(Mnozstvi,0.00)) as Mnozstvi, 				" & _
                                  "GetDate(), " & _
-                                 "sum(isnull(Mnozstvi,0.0) * isnull(FIFO_Cena,0.0))/SUM(isnull(Mnozstvi,0.0))  " & _
+                                 "isnull(sum(isnull(Mnozstvi,0.0) * isnull(FIFO_Cena,0.0))/NULLIF(SUM(isnull(Mnozstvi,0.0)),0),0.0)  " & _
                                  "FROM			(" & _
                            "SELECT		(SELECT isnull(MAX(ID),0) as ID FROM INVENTURA_SkladAC) + radek.ROWID as ID, " & _
                            "			" & iID & " as ID_Inventura, 	" & _
@@ -508,7 +510,7 @@ Public Class Inventura_Navrh
                                 "           Datum,  " & _
                                 "           Cena_MJ_Skladova " & _
                                 "           ) SELECT            " & _
-                                "(SELECT isnull(MAX(ID),0) as ID FROM INVENTURA_SkladAC) + 1 + SKLAD_Karty.ID as ID,            " & _
+                                "(SELECT isnull(MAX(ID),0) as ID FROM INVENTURA_Zapis) + 1 + SKLAD_Karty.ID as ID,            " & _
                                 "" & iID & " as ID_Inventura, " & _
                                 "          SKLAD_Produkty.ID_Parent as ID_Produkt, 				 " & _
                                 "          SKLAD_Karty.ID_Produkt as ID_Podprodukt, 	 " & _
@@ -546,7 +548,7 @@ Public Class Inventura_Navrh
                                              "-1, 							" & _
                                              "sum(isnull(Mnozstvi,0.00)) as Mnozstvi, 				" & _
                                              "GetDate(), 					" & _
-                                             "sum(isnull(Mnozstvi,0.0) * isnull(FIFO_Cena,0.0))/SUM(isnull(Mnozstvi,0.0))  " & _
+                                             "isnull(sum(isnull(Mnozstvi,0.0) * isnull(FIFO_Cena,0.0))/NULLIF(SUM(isnull(Mnozstvi,0.0)),0),0.0)  " & _
                                              "FROM				(" & _
                            "SELECT			(SELECT isnull(MAX(ID),0) as ID FROM INVENTURA_Zapis) + radek.ROWID as ID, " & _
                            "						" & iID & " as ID_Inventura, 	" & _
@@ -588,18 +590,20 @@ Public Class Inventura_Navrh
     End Sub
 
     Private Sub btnGetStartPos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetStartPos.Click
-        ' The returned value is stored even when it is 0 or less. In that case only the displayed
-        ' name is left as it was.
-        iIDStartPosition = Warehouse.SkladoveKarty.Karta.GetPositionList(False, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad)
-        If iIDStartPosition > 0 Then
+        ' A returned value of 0 or less leaves both the stored ID and the displayed name as they
+        ' were.
+        Dim iPozice As Integer = Warehouse.SkladoveKarty.Karta.GetPositionList(False, CboSklad.SelectedItem.DataValue)
+        If iPozice > 0 Then
+            iIDStartPosition = iPozice
             txtPoziceOd.Text = Warehouse.Locations.Location.GetPoziceNazev(iIDStartPosition)
         End If
     End Sub
 
     Private Sub btnGetEndPos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetEndPos.Click
-        ' The same rule as for the start position: a result of 0 or less is still stored.
-        iIDEndPosition = Warehouse.SkladoveKarty.Karta.GetPositionList(False, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad)
-        If iIDEndPosition > 0 Then
+        ' The same rule as for the start position: a result of 0 or less changes nothing.
+        Dim iPozice As Integer = Warehouse.SkladoveKarty.Karta.GetPositionList(False, CboSklad.SelectedItem.DataValue)
+        If iPozice > 0 Then
+            iIDEndPosition = iPozice
             txtPoziceDo.Text = Warehouse.Locations.Location.GetPoziceNazev(iIDEndPosition)
         End If
     End Sub
