@@ -126,7 +126,7 @@ Public Class Inventura_SeznamMP
 
             e.Layout.Bands(0).Columns("Kod_Produktu").Header.Caption = "Skladové" & Chr(13) & Chr(10) & "číslo"
             e.Layout.Bands(0).Columns("Kod_Skupiny").Header.Caption = "Číslo skupiny" & Chr(13) & Chr(10) & "(kat. číslo)"
-            e.Layout.Bands(0).Columns("Nazev_Polozky").Header.Caption = "Množství" & Chr(13) & Chr(10) & "MJ"
+            e.Layout.Bands(0).Columns("Mnozstvi").Header.Caption = "Množství" & Chr(13) & Chr(10) & "MJ"
             e.Layout.Bands(0).Columns("Cena_Celkem").Header.Caption = "Cena" & Chr(13) & Chr(10) & "celkem"
             e.Layout.Bands(0).Columns("Poznamka").Header.Caption = "Poznámka"
             e.Layout.Bands(0).Columns("Stav").Header.Caption = "Stav"
@@ -324,7 +324,7 @@ no_del:
                     If f.ShowDialog() = DialogResult.OK Then Nacist()
             End Select
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
