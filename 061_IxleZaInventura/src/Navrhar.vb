@@ -35,22 +35,25 @@ Public Class Navrhar
     Private Sub Provest()
         Dim rsM As New ADODB.Recordset
         rsM.Open("SELECT * FROM INVENTURA_MP where ID_Inventura=" & iIDInventura, Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
+        Try
 
-        Do While rsM.EOF = False
-            ' The keyset cursor lets RecordCount return the real row count, so the progress bar
-            ' has a true total.
-            Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress(rsM.RecordCount, rsM.AbsolutePosition, "Návrh inventury")
+            Do While rsM.EOF = False
+                ' The keyset cursor lets RecordCount return the real row count, so the progress bar
+                ' has a true total.
+                Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress(rsM.RecordCount, rsM.AbsolutePosition, "Návrh inventury")
 
-            ' Appending "" turns a Null field into an empty string, so Val gives 0 instead of
-            ' failing.
-            With New InternalFunctions(Val(rsM.Fields("ID").Value & ""), Core.NETCore.Database.cSysnum(rsM.Fields("Mnozstvi").Value & ""), Val(rsM.Fields("ID_Produkt").Value & ""))
-                .Navrhnout()
-            End With
+                ' Appending "" turns a Null field into an empty string, so Val gives 0 instead of
+                ' failing.
+                With New InternalFunctions(Val(rsM.Fields("ID").Value & ""), Core.NETCore.Database.cSysnum(rsM.Fields("Mnozstvi").Value & ""), Val(rsM.Fields("ID_Produkt").Value & ""))
+                    .Navrhnout()
+                End With
 
-            rsM.MoveNext()
-        Loop
-        rsM.Close()
-        rsM = Nothing
+                rsM.MoveNext()
+            Loop
+        Finally
+            rsM.Close()
+            rsM = Nothing
+        End Try
         Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress()
     End Sub
 
