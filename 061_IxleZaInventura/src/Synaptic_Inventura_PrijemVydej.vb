@@ -169,7 +169,7 @@ Public Class Synaptic_Inventura_PrijemVydej
                          "				WHEN	isnull(ID_Stav,0) = 3 THEN 1 " & _
                          "				WHEN	isnull(ID_Stav,0) = 0 THEN " & _
                          "						CASE " & _
-                         "						WHEN	INVENTURA_MP.Mnozstvi < 0 AND abs(INVENTURA_MP.Mnozstvi) > SKLAD_Karty.MJ_FIFO THEN 1 " & _
+                         "						WHEN	INVENTURA_MP.Mnozstvi < 0 AND abs(INVENTURA_MP.Mnozstvi) > isnull(SKLAD_Karty.MJ_FIFO,0.00) THEN 1 " & _
                          "						ELSE	" & _
                          "								CASE " & _
                          "								WHEN	INVENTURA_MP.Mnozstvi > 0 and isnull(INVENTURA_MP.Cena_MJ,0.0)=0.0 THEN 1 " & _
@@ -209,11 +209,13 @@ Public Class Synaptic_Inventura_PrijemVydej
             Dim DS As New DataSet
 
             Ad = New SqlClient.SqlDataAdapter(SQLstr, Database.Connection)
-            DS.Clear()
-            Ad.Fill(DS, "Tbl")
-            grdRozdily.SetDataBinding(DS, "Tbl")
-
-            Database.Close(Ad)
+            Try
+                DS.Clear()
+                Ad.Fill(DS, "Tbl")
+                grdRozdily.SetDataBinding(DS, "Tbl")
+            Finally
+                Database.Close(Ad)
+            End Try
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         Finally
@@ -723,6 +725,7 @@ Public Class Synaptic_Inventura_PrijemVydej
                          "FROM          INVENTURA_MP " & _
                          "              JOIN " & _
                          "              (SELECT ID , ID_Produkt FROM SKLAD_Karty WHERE ID_Sklad=" & iIDSklad & ") SkladKarty ON SkladKarty.ID_Produkt=INVENTURA_MP.ID_Produkt " & _
+                         "WHERE         INVENTURA_MP.ID_Inventura=" & iIDInvnetura & " " & _
                          "              "
 
 
@@ -1457,7 +1460,7 @@ Public Class Synaptic_Inventura_PrijemVydej
             End If
 
 
-            Database.Close(sqlCom)
+            Database.Close(sqlReader, sqlCom)
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
             ValidateDiffStates = False
