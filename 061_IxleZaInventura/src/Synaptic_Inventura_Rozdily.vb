@@ -88,7 +88,7 @@ Public Class Synaptic_Inventura_Rozdily
                 ' non-zero differences.
                 SQL = "SELECT        " & IIf(UltraCheckEditor1.Checked = True, "" & KartaInv & "", "INVENTURA_Sklad") & ".ID,  " & vbLf & _
                        "               " & KartaInv & ".ID_Inventura,  " & vbLf & _
-                       "               " & KartaInv & ".ID_Produkt,  " & vbLf & _
+                       "               ProductList.ID_Produkt,  " & vbLf & _
                        "               " & KartaInv & ".ID_SkladKarta,  " & vbLf & _
                        "               Produkty.Kod_Zbozi as KodProduktu, " & vbLf & _
                        "               std_Produkty.Kod_Zbozi,  " & vbLf & _
@@ -126,7 +126,7 @@ Public Class Synaptic_Inventura_Rozdily
                        "               ON  Produkty.ID_Dodavatel = SYSTEM_Kontakty.ID  " & vbLf & _
                        "               LEFT JOIN " & vbLf & _
                        "               (select min(id) as min_id, id_produkt,ID_Kontakt from SYSTEM_Kontakty_Cross group by id_produkt, ID_Kontakt) as Minicross " & vbLf & _
-                       "               ON " & KartaInv & ".ID_Produkt=Minicross.ID_Produkt and Minicross.ID_Kontakt = SYSTEM_Kontakty.ID " & vbLf & _
+                       "               ON ProductList.ID_Produkt=Minicross.ID_Produkt and Minicross.ID_Kontakt = SYSTEM_Kontakty.ID " & vbLf & _
                        "               LEFT JOIN " & vbLf & _
                        "               SYSTEM_Kontakty_Cross " & vbLf & _
                        "               ON SYSTEM_Kontakty_cross.ID = Minicross.min_id " & vbLf & _
@@ -153,7 +153,7 @@ Public Class Synaptic_Inventura_Rozdily
                 ' SKLAD_Karty_Skupiny_PoziceZ for this warehouse.
                 SQL = vbLf & "SELECT         " & KartaInv & ".ID,  " & vbLf & _
                       "               " & KartaInv & ".ID_Inventura,  " & vbLf & _
-                      "               " & KartaInv & ".ID_Produkt,  " & vbLf & _
+                      "               ProductList.ID_Produkt,  " & vbLf & _
                       "               -1 as ID_SkladKarta,  " & vbLf & _
                       "               '' as KodProduktu, " & vbLf & _
                       "               std_Produkty.Kod_Zbozi,  " & vbLf & _
@@ -167,8 +167,8 @@ Public Class Synaptic_Inventura_Rozdily
                       "               isnull(INVENTURA_Zapis.Mnozstvi,0.00) - isnull( " & KartaInv & ".Mnozstvi,0.00) as Rozdil ,  " & vbLf & _
                       "				0.00 as  RozdilCena,  " & vbLf & _
                       "               " & KartaInv & ".Datum , " & vbLf & _
-                      "               " & IIf(CustomCreation, Core.NETCore.Warehouse.Locations.Location.DynamicPositionsWithPatternInOneLine(Core.NETCore.Warehouse.Locations.Location.OnStockTypes.WithStock, KartaInv & ".ID_Produkt", iIDSklad), " SKLAD_Karty_Skupiny_PoziceZ.Pozice ") & " as Pozice, " & vbLf & _
-                       "               " & IIf(CustomCreation, Core.NETCore.Warehouse.Locations.Location.DynamicPositionsWithPatternInOneLine(Core.NETCore.Warehouse.Locations.Location.OnStockTypes.WithoutStock, KartaInv & ".ID_Produkt", iIDSklad), "''") & " as PozicePrazdne, " & vbLf & _
+                      "               " & IIf(CustomCreation, Core.NETCore.Warehouse.Locations.Location.DynamicPositionsWithPatternInOneLine(Core.NETCore.Warehouse.Locations.Location.OnStockTypes.WithStock, "ProductList.ID_Produkt", iIDSklad), " SKLAD_Karty_Skupiny_PoziceZ.Pozice ") & " as Pozice, " & vbLf & _
+                       "               " & IIf(CustomCreation, Core.NETCore.Warehouse.Locations.Location.DynamicPositionsWithPatternInOneLine(Core.NETCore.Warehouse.Locations.Location.OnStockTypes.WithoutStock, "ProductList.ID_Produkt", iIDSklad), "''") & " as PozicePrazdne, " & vbLf & _
                        "               '' as Cizi_kod, " & vbLf & _
                        "               '' as Cizi_znacka " & vbLf & _
                        "FROM      (SELECT ID_Produkt, ID_Inventura FROM (SELECT ID_Produkt, ID_Inventura FROM   " & KartaInv & "  WHERE ID_Inventura=" & iIDInventura & " UNION SELECT ID_Produkt, ID_Inventura  FROM Inventura_Zapis WHERE ID_Inventura=" & iIDInventura & ") ProductList GROUP BY ID_Produkt, ID_Inventura ) ProductList " & vbLf & _
@@ -181,7 +181,7 @@ Public Class Synaptic_Inventura_Rozdily
                        "               (SELECT Sum(Mnozstvi) as Mnozstvi , sum(isnull(Cena_MJ_Skladova,0.0) * isnull(Mnozstvi,0.0)) as Cena_Skladova, ID_Produkt , ID_Inventura FROM INVENTURA_Zapis GROUP BY ID_Produkt,ID_Inventura) INVENTURA_Zapis " & vbLf & _
                        "               ON  ProductList.ID_Produkt = INVENTURA_Zapis.ID_Produkt AND  ProductList.ID_Inventura = INVENTURA_Zapis.ID_Inventura " & vbLf & _
                        "               LEFT JOIN " & vbLf & _
-                       "               SKLAD_Karty_Skupiny_PoziceZ with (nolock) ON SKLAD_Karty_Skupiny_PoziceZ.ID_Skupina = " & KartaInv & ".ID_Produkt AND SKLAD_Karty_Skupiny_PoziceZ.ID_Sklad = " & iIDSklad & " " & vbLf & _
+                       "               SKLAD_Karty_Skupiny_PoziceZ with (nolock) ON SKLAD_Karty_Skupiny_PoziceZ.ID_Skupina = ProductList.ID_Produkt AND SKLAD_Karty_Skupiny_PoziceZ.ID_Sklad = " & iIDSklad & " " & vbLf & _
                        "                " & vbLf & _
                        "WHERE   isnull( " & KartaInv & ".Mnozstvi,0) - isnull(INVENTURA_Zapis.Mnozstvi,0) <> 0 "
 
@@ -427,9 +427,14 @@ Public Class Synaptic_Inventura_Rozdily
                                                              "WHERE      INVENTURA_Zapis.ID_Inventura = @ID_Inventura And INVENTURA_Zapis.ID_SkladKarta > 0 ", Core.NETCore.Database.Connection)
                             SqlComm.Parameters.AddWithValue("@ID_Inventura", iIDInventura)
 
-                            SqlComm.CommandTimeout = 600000
-                            SqlComm.ExecuteNonQuery()
-                            Core.NETCore.Database.Close(SqlComm)
+                            Try
+                                SqlComm.CommandTimeout = 600000
+                                SqlComm.ExecuteNonQuery()
+                            Finally
+                                Core.NETCore.Database.Close(SqlComm)
+                                Me.Cursor = System.Windows.Forms.Cursors.Default
+                                Core.NETCore.UserInterface.MainForm.GetNew().SetCursor(System.Windows.Forms.Cursors.Default)
+                            End Try
 
                         Else
                             ' Leaves before the cursor reset, which is fine because the cursor was
