@@ -327,8 +327,13 @@ Public Class Synaptic_Inventura_StavSkladu
 
                             ' CommandTimeout counts seconds, so 600000 allows about 6.9 days.
                             iCmd.CommandTimeout = 600000
-                            iCmd.ExecuteNonQuery()
-                            NETCore.Database.Close(iCmd)
+                            Try
+                                iCmd.ExecuteNonQuery()
+                            Finally
+                                NETCore.Database.Close(iCmd)
+                                Me.Cursor = Cursors.Default
+                                NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.Default)
+                            End Try
 
                             ' Reloads so the new prices are shown.
                             Nacist()
@@ -360,14 +365,18 @@ Public Class Synaptic_Inventura_StavSkladu
 
                         ' This reads the current selection, so it must run before Nacist reloads
                         ' the grid. Each selected row is deleted by its own command, keyed by ID.
-                        For x As Integer = 0 To Grd.Selected.Rows.Count - 1
+                        Try
+                            For x As Integer = 0 To Grd.Selected.Rows.Count - 1
 
-                            iComm.CommandText = "DELETE     INVENTURA_Sklad  WHERE  INVENTURA_Sklad.ID= " & Grd.Selected.Rows(x).Cells("ID").Value
-                            iComm.ExecuteNonQuery()
+                                iComm.CommandText = "DELETE     INVENTURA_Sklad  WHERE  INVENTURA_Sklad.ID= " & Grd.Selected.Rows(x).Cells("ID").Value
+                                iComm.ExecuteNonQuery()
 
-                        Next
-
-                        NETCore.Database.Close(iComm)
+                            Next
+                        Finally
+                            NETCore.Database.Close(iComm)
+                            Me.Cursor = Cursors.Default
+                            NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.Default)
+                        End Try
                         ' Reloads so the grid matches the database after deletion.
                         Nacist()
                     Else
@@ -377,6 +386,7 @@ Public Class Synaptic_Inventura_StavSkladu
             End Select
 
         Catch ex As Exception
+            NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
 
