@@ -759,8 +759,11 @@ Public Class ctlObjednavky
         Dim Command As New SqlClient.SqlCommand("UPDATE OBJEDNAVKY_Polozky " & _
                                                 " SET Mnozstvi_Zruseno=Mnozstvi_Zruseno +" & cSQLnum(MJ) & _
                                                 " where ID=" & IDPolozka, Connection)
-        Command.ExecuteNonQuery()
-        Close(Command)
+        Try
+            Command.ExecuteNonQuery()
+        Finally
+            Close(Command)
+        End Try
     End Sub
 
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
