@@ -77,7 +77,7 @@ Public Class ctlOrderManagerCustomers
             zSQLString = zSQLString & " 				OBJEDNAVKY_Polozky.CustomerInfo2 as		CustomerInfo2, " & vbNewLine
             zSQLString = zSQLString & " 				OBJEDNAVKY_Polozky.CustomerInfo3 as		CustomerInfo3, " & vbNewLine
             zSQLString = zSQLString & " 				ProduktyOrigin.ID_Parent as				IDSkupina,  " & vbNewLine
-            zSQLString = zSQLString & " 				ProduktyOrigin.ID as					IDDodavatel ,  " & vbNewLine
+            zSQLString = zSQLString & " 				ProduktyOrigin.ID_Dodavatel as			IDDodavatel ,  " & vbNewLine
             zSQLString = zSQLString & " 				OBJEDNAVKY.ID_Kontakt as			    IDOdberatel, " & vbNewLine
             ' This flag is 1 only when the supplier has a non-zero bonus; NULL counts as 0.
             zSQLString = zSQLString & "              CASE WHEN isnull(Dodavatel.Dodavatel_Bonus,0.00) != 0.00 THEN 1 ELSE 0 END as BonusEnabled , " & vbNewLine
