@@ -228,7 +228,7 @@ Public Class frmUzavritObjednavky
         SQL = "SELECT * FROM DOKLADY WHERE      ID_Kontakt=" & iIDDodavatel & _
               " AND            ID_TypDokladu=" & 1 & _
               " AND            ID_DruhDokladu=" & Vydane.Enums.Druhy.DlHodnoty & _
-              " AND            Cislo_Dokladu Like @CisloDokladu "
+              " AND            Cislo_Dokladu = @CisloDokladu "
         cm = New SqlCommand(SQL, Core.NETCore.Database.Connection)
         cm.Parameters.AddWithValue("@CisloDokladu", Trim(TxtCisloDokladu.Text))
         dr = cm.ExecuteReader
@@ -276,16 +276,15 @@ Public Class frmUzavritObjednavky
     Private Sub ImportObjednavky(ByVal IDDoklad As Integer)
         Dim Akt As Integer = 1
         For Each lvi As Infragistics.Win.UltraWinListView.UltraListViewItem In lstOrdersStock.CheckedItems
-            ImportObjednavka(IDDoklad, Val(lvi.Key & ""), Akt, lstOrdersStock.CheckedItems.Count)
-            If chkVyrizeno.Checked Then
+            If ImportObjednavka(IDDoklad, Val(lvi.Key & ""), Akt, lstOrdersStock.CheckedItems.Count) AndAlso chkVyrizeno.Checked Then
                 Core.NETCore.Objednavky.Dodavatele.Objednavka.Uzavreno(Val(lvi.Key & "")) = True
             End If
             Akt = Akt + 1
         Next
 
     End Sub
-    Private Sub ImportObjednavka(ByVal IDDoklad As Integer, ByVal IDObjednavka As Integer, ByVal Aktualni As Integer, ByVal Celkem As Integer)
-        If Not AccessRightManager.OveritOpravneni(ARlong.Obj_DS_Vybrat_objednavku_do_dl) Then Return
+    Private Function ImportObjednavka(ByVal IDDoklad As Integer, ByVal IDObjednavka As Integer, ByVal Aktualni As Integer, ByVal Celkem As Integer) As Boolean
+        If Not AccessRightManager.OveritOpravneni(ARlong.Obj_DS_Vybrat_objednavku_do_dl) Then Return False
 
         Dim SQLCommand As SqlClient.SqlCommand, sdr As SqlDataReader = Nothing
         Dim IDPolDL As Integer
@@ -357,6 +356,7 @@ Public Class frmUzavritObjednavky
                 End If
             End While
             Core.NETCore.Database.Close(sdr, SQLCommand)
+            ImportObjednavka = True
 
 
         Catch ex As Exception
@@ -366,7 +366,7 @@ Public Class frmUzavritObjednavky
 
             Core.NETCore.UserInterface.MainForm.GetNew.RaiseProgress()
         End Try
-    End Sub
+    End Function
 
     Private Sub btnFilterBrands_CheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilterBrands_CheckAll.Click
         Dim litem As Infragistics.Win.UltraWinListView.UltraListViewItem
