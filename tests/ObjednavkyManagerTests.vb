@@ -45,6 +45,7 @@ Public Class ObjednavkyManagerTests
         Value("DELETE FROM PROVOZOVNY_CIS_Sklady WHERE Name=N'Test 053M sklad'")
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'T053M-SVICKA'")
         Value("DELETE FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@ID; DELETE FROM SYSTEM_Kontakty_EDISettings WHERE IDPartner=@ID", IDDodavatel)
+        Value("DELETE FROM SYSTEM_Kontakty_Dodavatele_StavSkladu WHERE ID_Skupina=@ID; DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy=N'Test 053M Dodavatel 2'", IDSkupina)
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", IDDodavatel)
     End Sub
 
@@ -229,6 +230,42 @@ Public Class ObjednavkyManagerTests
         Using F = OpenStock()
             Click(F, "btnRefresh")
             Assert.Equal(IDSklad2, CInt(GroupRow(F).ChildBands(1).Rows.Cast(Of UltraGridRow).Single.Cells("ID_Sklad").Value))
+        End Using
+    End Sub
+
+    ''' <summary>Availability counted: the cheaper supplier has 4 of the 10 missing, the next one gets the 6 left.</summary>
+    <Fact>
+    Public Sub orderwizard_GivesTheNextSupplierOnlyWhatTheCheaperOneLacks()
+        SetClosing("0")
+        Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, Minimum_MJ, Maximum_MJ) VALUES (1, @ID, 0, 10, 20)", IDProdukt)
+        Dim IDDodavatel2 = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, JeDodavatel, JeDodavatel_Zbozi, JeDodavatel_Zkratka) VALUES (N'Test 053M Dodavatel 2', 1, 1, N'T53N'); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent, ID_Level, Archivace, ID_Dodavatel, Cena_Nakupni) VALUES (N'T053M-SVICKA', " & IDSkupina & ", 2, 0, @ID, 130)", IDDodavatel2)
+        Value("INSERT INTO SYSTEM_Kontakty_Dodavatele_StavSkladu (ID_Partner, ID_Skupina, MJ_Skladem) VALUES (" & IDDodavatel & ", @ID, 4), (" & IDDodavatel2 & ", @ID, 20)", IDSkupina)
+        Using F = OpenStock()
+            Click(F, "btnRefresh")
+            Find(Of Ixleza.Controls.IStandardOption)(F, "optNavrhDoMinima").Checked = True
+            Find(Of Ixleza.Controls.IStandardOption)(F, "optPouzeDodavatele").Checked = True
+            Click(F, "btnNavrhJenSkladem")
+            Assert.Equal({4.0, 6.0}, GroupRow(F).ChildBands(0).Rows.Cast(Of UltraGridRow).OrderBy(Function(r) CDbl(r.Cells("NakupniCena").Value)).Select(Function(r) CDbl(r.Cells("MJObjednat").Value)))
+        End Using
+    End Sub
+
+    ''' <summary>All branches: the other store gives its 2 and the 1 it lacks is added to its row once, making 3.</summary>
+    <Fact>
+    Public Sub orderwizardcustomers_AllBranchesAddsTheMissingRestToTheFirstStoreOnce()
+        Dim IDSklad2 = CInt(Value("INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Stredisko, ID_Level, Number, Name, Archivace) VALUES (1, 1, N'T53', N'Test 053M sklad', 0); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, MJ_Rezervace, FIFO_Cena) VALUES (" & IDSklad2 & ", @ID, 2, 0, 90)", IDProdukt)
+        Dim IDObjednavka = CInt(Value("INSERT INTO OBJEDNAVKY (ID_Typ, Datum, Cislo_Objednavky, ID_Kontakt, ID_Prijemce, ID_Stredisko, ID_Sklad) VALUES (1, getdate(), N'T053M-ODB', @ID, -1, 1, 1); SELECT SCOPE_IDENTITY()", IDDodavatel))
+        Dim IDPolozka = CInt(Value("INSERT INTO OBJEDNAVKY_Polozky (ID_Objednavka, ID_Produkt, Mnozstvi, Mnozstvi_Dodano, Mnozstvi_Zruseno, Cena_MJ_PoSleve) VALUES (" & IDObjednavka & ", @ID, 3, 0, 0, 150); SELECT SCOPE_IDENTITY()", IDProdukt))
+        Using F As New frmOrderManagerCustomers
+            F.ModuleKey = "orderwizardcustomers"
+            F.Show()
+            Application.DoEvents()
+            Click(F, "btnRefresh")
+            Dim Row = Find(Of UltraGrid)(F, "grd").Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("IDPolozkaObjednavky").Value) = IDPolozka)
+            Find(Of Ixleza.Controls.IStandardOption)(F, "optVsePobocky").Checked = True
+            Click(F, "btnNavrh")
+            Assert.Equal(3.0, CDbl(Row.ChildBands(1).Rows.Cast(Of UltraGridRow).Single.Cells("MJObjednat").Value))
         End Using
     End Sub
 
