@@ -812,16 +812,16 @@ Public Class Synaptic_Objednavky_Prijate_Polozky
         ' as 1 and service rows as 2. ID_Typ is never null, so CInt cannot see DBNull here.
         Select Case CInt(e.Row.Cells("ID_Typ").Value)
             Case 1
-                ' Val(x & "") turns a null cell into 0. A goods row gets the released icon
+                ' cSysnum(x & "") turns a null cell into 0. A goods row gets the released icon
                 ' when the remaining qty equals ConfirmedQty, when both are positive, or when
                 ' nothing remains. For example remaining 5 and confirmed 3 is released, while
                 ' remaining 5 and confirmed 0 is not.
-                If Val(e.Row.Cells("Mnozstvi_Zbyva").Value & "") = Val(e.Row.Cells("ConfirmedQty").Value & "") Then
+                If Database.cSysnum(e.Row.Cells("Mnozstvi_Zbyva").Value & "") = Database.cSysnum(e.Row.Cells("ConfirmedQty").Value & "") Then
                     e.Row.Cells("ImgUvolneno").Appearance = Grd.DisplayLayout.Appearances("IsReleased")
-                ElseIf Not Val(e.Row.Cells("Mnozstvi_Zbyva").Value & "") = Val(e.Row.Cells("ConfirmedQty").Value & "") And Val(e.Row.Cells("Mnozstvi_Zbyva").Value & "") > 0.0 And Val(e.Row.Cells("ConfirmedQty").Value & "") > 0.0 Then
+                ElseIf Not Database.cSysnum(e.Row.Cells("Mnozstvi_Zbyva").Value & "") = Database.cSysnum(e.Row.Cells("ConfirmedQty").Value & "") And Database.cSysnum(e.Row.Cells("Mnozstvi_Zbyva").Value & "") > 0.0 And Database.cSysnum(e.Row.Cells("ConfirmedQty").Value & "") > 0.0 Then
                     e.Row.Cells("ImgUvolneno").Appearance = Grd.DisplayLayout.Appearances("IsReleased")
                 Else
-                    If Val(e.Row.Cells("Mnozstvi_Zbyva").Value & "") = 0.0 Then
+                    If Database.cSysnum(e.Row.Cells("Mnozstvi_Zbyva").Value & "") = 0.0 Then
                         e.Row.Cells("ImgUvolneno").Appearance = Grd.DisplayLayout.Appearances("IsReleased")
                     Else
                         e.Row.Cells("ImgUvolneno").Appearance = Grd.DisplayLayout.Appearances("IsNotReleased")
