@@ -339,7 +339,7 @@ PREJDI_NA_DALSI:
     Private Sub grd_InitializeRow(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) Handles grd.InitializeRow
 
         If e.Row.Band.Index = 0 Then
-            If Val(e.Row.Cells("MJObjednano").Value & "") > 0 Then
+            If cSysnum(e.Row.Cells("MJObjednano").Value & "") > 0 Then
 
                 ' The appearance is created once and shared by all product rows that already have
                 ' a quantity on order.
