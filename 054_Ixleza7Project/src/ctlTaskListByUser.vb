@@ -172,8 +172,8 @@ Public Class ctlTaskListByUser
                   "						PROJECT_Items Items ON Members.IDTaskItem=Items.ID " & _
                   "						" & _
                   "                       LEFT JOIN " & _
-                  "                       PROJECT_Items_Recurrence ON PROJECT_Items_Recurrence.IDProjectItem=Items.ID AND PROJECT_Items_Recurrence.RecurDate <=  GetDate() AND isnull(PROJECT_Items_Recurrence.TaskFinished,0) = " & _
-                  IIf(iViewType = Core.NETCore.Project.Enums.ListTermViewType.Finished, "1", "0") & "  " & _
+                  "                       PROJECT_Items_Recurrence ON PROJECT_Items_Recurrence.ID=(SELECT TOP 1 R.ID FROM PROJECT_Items_Recurrence R WHERE R.IDProjectItem=Items.ID AND R.RecurDate <=  GetDate() AND isnull(R.TaskFinished,0) = " & _
+                  IIf(iViewType = Core.NETCore.Project.Enums.ListTermViewType.Finished, "1", "0") & " ORDER BY R.RecurDate, R.ID) " & _
                   "                       Left Join " & _
                   "                       Project " & _
                   "                       ON PROJECT.ID=Items.IDProject " & _
