@@ -146,14 +146,14 @@ Public Class ctlTaskListEmbedded
 
         ' Must stay the last select item, because the fragment before it ends with a comma.
         sSQL &= "                       Items.TaskName as TaskSubject "
-        ' Items keeps only rows with IDProject = -1 that appear in @IDs. The LEFT JOIN matches
-        ' recurrences dated today or earlier. A task with several matching recurrences appears
-        ' once per match, and one with none gets IDRecurrence -1. isnull(Recurrence,0) treats NULL
-        ' as 0, so such rows pass the final WHERE.
+        ' Items keeps only rows with IDProject = -1 that appear in @IDs. The LEFT JOIN takes the
+        ' earliest matching recurrence dated today or earlier, so a task appears once, and one with
+        ' none gets IDRecurrence -1. isnull(Recurrence,0) treats NULL as 0, so such rows pass the
+        ' final WHERE.
         sSQL &= " FROM	" & _
                     "				(SELECT * FROM project_items WHERE IDProject =-1 and ID in (SELECT ID FROM @IDs)) Items " & _
                     "                       LEFT JOIN " & _
-                    "                       PROJECT_Items_Recurrence ON PROJECT_Items_Recurrence.IDProjectItem=Items.ID AND PROJECT_Items_Recurrence.RecurDate <=  GetDate() AND isnull(PROJECT_Items_Recurrence.TaskFinished,0) = " & IIf(iViewType = Enums.ListTermViewType.AllTasks, "1", "0") & " " & _
+                    "                       PROJECT_Items_Recurrence ON PROJECT_Items_Recurrence.ID=(SELECT TOP 1 R.ID FROM PROJECT_Items_Recurrence R WHERE R.IDProjectItem=Items.ID AND R.RecurDate <=  GetDate() AND isnull(R.TaskFinished,0) = " & IIf(iViewType = Enums.ListTermViewType.AllTasks, "1", "0") & " ORDER BY R.RecurDate, R.ID) " & _
                      "                       Left Join " & _
                      "                       Project " & _
                      "                       ON PROJECT.ID=Items.IDProject " & _
