@@ -1001,13 +1001,17 @@ Public Class ctlTaskList
         End Select
     End Sub
     ''' <summary>
-    ''' This reloads on any task change, whatever TaskID it carries. Eh is a shared handler, so its
-    ''' event can still arrive after this control is disposed; hence the check.
+    ''' This reloads on any task change, whatever TaskID it carries. Eh is a shared handler; the
+    ''' subscription is dropped when this control is disposed, and the check stops a reload there.
     ''' </summary>
     Private Sub Eh_OnTaskChange(ByVal TaskID As Integer) Handles Eh.OnTaskChange
         If Me.IsDisposed = False Then
             LoadFormInternal()
         End If
+    End Sub
+
+    Private Sub ctlTaskList_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Eh = Nothing
     End Sub
 
     Public Event OnSelectionChange()
