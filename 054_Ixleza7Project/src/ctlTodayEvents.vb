@@ -363,9 +363,9 @@ Public Class ctlTodayEvents
     End Function
 
     ''' <summary>
-    ''' The WithEvents subscription is not removed in Dispose, so this check keeps a disposed
-    ''' control from querying and rebinding. The event ID is not used, and any change reloads the
-    ''' full list.
+    ''' The WithEvents subscription is dropped when the control is disposed; this check keeps a
+    ''' disposed control from querying and rebinding. The event ID is not used, and any change
+    ''' reloads the full list.
     ''' </summary>
     Private Sub Eh_OnEventChange(ByVal EventID As Integer) Handles Eh.OnEventChange
         If Me.IsDisposed Then Exit Sub
@@ -378,6 +378,10 @@ Public Class ctlTodayEvents
     Private Sub Eh_OnTaskChange(ByVal TaskID As Integer) Handles Eh.OnTaskChange
         If Me.IsDisposed Then Exit Sub
         InitForm()
+    End Sub
+
+    Private Sub ctlTodayEvents_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Eh = Nothing
     End Sub
 
 End Class
