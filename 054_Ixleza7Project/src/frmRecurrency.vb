@@ -316,6 +316,7 @@ Public Class frmRecurrency
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception
+            iSaveFailed = True
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation)
         Finally
             ' Uklid
