@@ -107,7 +107,7 @@ Public Class ProjectTests
         Host.Dispose()
         Ixleza.Controls.UI.MDIForm = MainWindow
         Core.NETCore.Partneri.Partner.SetNew(Partners)
-        Value("DELETE FROM PROJECT_Items_Team WHERE IDTaskItem IN (SELECT ID FROM PROJECT_Items WHERE IDPartner=@ID); DELETE FROM PROJECT_Items_Recipient WHERE IDItem IN (SELECT ID FROM PROJECT_Items WHERE IDPartner=@ID); DELETE FROM PROJECT_Items WHERE IDPartner=@ID; DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+        Value("DELETE FROM PROJECT_Items_Recurrence WHERE IDProjectItem IN (SELECT ID FROM PROJECT_Items WHERE IDPartner=@ID); DELETE FROM PROJECT_Items_Team WHERE IDTaskItem IN (SELECT ID FROM PROJECT_Items WHERE IDPartner=@ID); DELETE FROM PROJECT_Items_Recipient WHERE IDItem IN (SELECT ID FROM PROJECT_Items WHERE IDPartner=@ID); DELETE FROM PROJECT_Items WHERE IDPartner=@ID; DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
         Value("DELETE FROM PROJECT_Events WHERE IDUserAssigned=@ID", Admin)
     End Sub
 
@@ -256,6 +256,63 @@ Public Class ProjectTests
             Assert.Equal(1, CInt(Value("SELECT TaskFinished FROM PROJECT_Items WHERE IDPartner=@ID", Partner)))
             ' A closed task leaves the list of open ones.
             Assert.DoesNotContain("Objednat díly", Subjects(L))
+            Assert.Empty(Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TasksList_ATaskWithSeveralDueRecurrencesIsListedOnce()
+        ' A repeated task the user supervises, with two occurrences due and not finished.
+        Dim Task = CInt(Value("INSERT INTO PROJECT_Items (IDPartner, IDProject, IDSupervisor, TaskName, TaskFinished, Recurrence) VALUES (@ID, -1, 1, N'Týdenní kontrola', 0, 1); SELECT SCOPE_IDENTITY()", Partner))
+        Dim First = CInt(Value("INSERT INTO PROJECT_Items_Recurrence (IDProject, IDProjectItem, RecurDate) VALUES (-1, @ID, dateadd(day, -14, getdate())); SELECT SCOPE_IDENTITY()", Task))
+        Value("INSERT INTO PROJECT_Items_Recurrence (IDProject, IDProjectItem, RecurDate) VALUES (-1, @ID, dateadd(day, -7, getdate()))", Task)
+        Using F = Open(Of frmTasksList)()
+            Dim Rows = Find(Of Core.IxleZaGrid)(Find(Of ctlTaskList)(F, "CtlTaskList2"), "IxleZaGrid1").Rows.Where(Function(r) CStr(r.Cells("TaskSubject").Value) = "Týdenní kontrola").ToList
+            ' One row, which opens the earliest occurrence still due.
+            Assert.Single(Rows)
+            Assert.Equal(First, CInt(Rows(0).Cells("IDRecurrence").Value))
+            Assert.Empty(Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Calendar_APartnerPickedForAnEventIsSaved()
+        Dim Ev = CInt(Value("INSERT INTO PROJECT_Events (IDProject, IDUserAssigned, EventName, DateStart, DateFinish) VALUES (-1, @ID, N'Schůzka', dateadd(hour, 10, convert(date, getdate())), dateadd(minute, 630, convert(date, getdate()))); SELECT SCOPE_IDENTITY()", Admin))
+        Using F = Open(Of frmCalendar)()
+            ' A double-click on the event in the 'Den' tab opens its editor; the only change is the partner.
+            Dim Tabs = Find(Of Ixleza.Controls.ITab)(F, "ITab2")
+            Tabs.SelectedTab = Tabs.Tabs("DayView")
+            Dim Days = Find(Of UltraDayView)(F, "ViewDays")
+            Dim List = Days.Controls.OfType(Of ListView).Single
+            List.Items(Days.VisibleAppointments.IndexOf(Days.VisibleAppointments.Single(Function(a) a.Subject = "Schůzka"))).Selected = True
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(List, {EventArgs.Empty})
+            Dim Dlg = OpenDialog(Of frmAddEvent)()
+            Find(Of Infragistics.Win.Misc.UltraButton)(Dlg, "btnGetCustomer").PerformClick()
+            Assert.True(Find(Of Control)(Dlg, "btnOK").Enabled)
+            Find(Of Infragistics.Win.Misc.UltraButton)(Dlg, "btnOK").PerformClick()
+            Application.DoEvents()
+            Assert.Equal(Partner, CInt(Value("SELECT IDPartner FROM PROJECT_Events WHERE ID=@ID", Ev)))
+            Assert.Empty(Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Calendar_ATaskMovedToAnotherDayStaysThereAfterAReload()
+        Dim Task = CInt(Value("INSERT INTO PROJECT_Items (IDPartner, TaskName, ViewInEvents, PlanedDate_Start, TaskFinished) VALUES (@ID, N'Servis vozidla', 1, dateadd(day, 1, getdate()), 0); SELECT SCOPE_IDENTITY()", Partner))
+        Value("INSERT INTO PROJECT_Items_Team (IDTaskItem, IDUser) VALUES (@ID, 1)", Task)
+        Using F = Open(Of frmCalendar)()
+            Dim Tabs = Find(Of Ixleza.Controls.ITab)(F, "ITab2")
+            Tabs.SelectedTab = Tabs.Tabs("DayView")
+            Dim Days = Find(Of UltraDayView)(F, "ViewDays")
+            Days.CalendarInfo.ActivateDay(Date.Today.AddDays(1))
+            ' Alt+Right on the item moves it a day on, as dragging it does.
+            Dim List = Days.Controls.OfType(Of ListView).Single
+            List.Items(Days.VisibleAppointments.IndexOf(Days.VisibleAppointments.Single(Function(a) a.Subject = "Servis vozidla"))).Selected = True
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(List, {New KeyEventArgs(Keys.Right Or Keys.Alt)})
+            Application.DoEvents()
+            F.InitForm()
+            Days.CalendarInfo.ActivateDay(Date.Today.AddDays(2))
+            Assert.Equal(Date.Today.AddDays(2), Days.VisibleAppointments.Single(Function(a) a.Subject = "Servis vozidla").StartDateTime.Date)
             Assert.Empty(Shown)
         End Using
     End Sub
