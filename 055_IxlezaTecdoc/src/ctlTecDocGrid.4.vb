@@ -414,6 +414,9 @@ Partial Public Class ctlTecDocGrid
             loc_AssignedArticlesByIdsRequest.priceDate = 20080101
 
             loc_AssignedArticlesByIds2Response = TecDoc.getAssignedArticlesByIds2(loc_AssignedArticlesByIdsRequest)
+            If loc_AssignedArticlesByIds2Response.data Is Nothing OrElse loc_AssignedArticlesByIds2Response.data.array Is Nothing Then
+                Return Result
+            End If
 
             For Each loc_assignedArticle In loc_AssignedArticlesByIds2Response.data.array
 
@@ -422,23 +425,27 @@ Partial Public Class ctlTecDocGrid
                 If loc_assignedArticle.assignedArticle.hasPartList Then iNewItem.TecDocHasPartList = True
                 If loc_assignedArticle.assignedArticle.hasCsGraphics Then iNewItem.TecDocHasCsGraphics = True
 
-                For Each attribute In loc_assignedArticle.articleAttributes.array
-                    iNewItem.Add(attribute.attrName.ToString, attribute.attrValue, attribute.attrUnit, InterfaceDefinition.RALMETEC.WebCatalogItem.WebCatalogItemSourceType.TecDoc)
-                    ' Attribute 100 is kept in the attribute list and also copied to
-                    ' AdditionalInfo.
-                    If attribute.attrId = 100 Then
-                        iNewItem.AdditionalInfo = attribute.attrValue.ToString()
-                    End If
-                Next
+                If loc_assignedArticle.articleAttributes IsNot Nothing AndAlso loc_assignedArticle.articleAttributes.array IsNot Nothing Then
+                    For Each attribute In loc_assignedArticle.articleAttributes.array
+                        iNewItem.Add(attribute.attrName.ToString, attribute.attrValue, attribute.attrUnit, InterfaceDefinition.RALMETEC.WebCatalogItem.WebCatalogItemSourceType.TecDoc)
+                        ' Attribute 100 is kept in the attribute list and also copied to
+                        ' AdditionalInfo.
+                        If attribute.attrId = 100 Then
+                            iNewItem.AdditionalInfo = attribute.attrValue.ToString()
+                        End If
+                    Next
+                End If
 
                 ' Only the first document of type 5 or 1 becomes the image reference; any later
                 ' match is ignored.
-                For Each document In loc_assignedArticle.articleDocuments.array
-                    If document.docTypeId = 5 Or document.docTypeId = 1 Then
-                        iNewItem.TecDocImageDocumentID = CInt(document.docId)
-                        Exit For
-                    End If
-                Next
+                If loc_assignedArticle.articleDocuments IsNot Nothing AndAlso loc_assignedArticle.articleDocuments.array IsNot Nothing Then
+                    For Each document In loc_assignedArticle.articleDocuments.array
+                        If document.docTypeId = 5 Or document.docTypeId = 1 Then
+                            iNewItem.TecDocImageDocumentID = CInt(document.docId)
+                            Exit For
+                        End If
+                    Next
+                End If
 
                 For i = 1 To Result.Count
                     ' Articles are matched back by ArticleID, and a returned article without an ID
@@ -447,11 +454,13 @@ Partial Public Class ctlTecDocGrid
                     If Result.Item(i).TecDocItem.ArticleID = loc_assignedArticle.assignedArticle.articleId.GetValueOrDefault(-1) Then
                         Result.Item(i).TechnicalInformations = iNewItem
                         Dim UN As String = ""
-                        For Each u In loc_assignedArticle.usageNumbers.array
-                            ' Usage numbers are joined with ", " and no leading separator, so A1
-                            ' and B2 give "A1, B2"; an article with none gets an empty string.
-                            UN = UN & IIf(UN.Length = 0, u.usageNumber, ", " & u.usageNumber)
-                        Next
+                        If loc_assignedArticle.usageNumbers IsNot Nothing AndAlso loc_assignedArticle.usageNumbers.array IsNot Nothing Then
+                            For Each u In loc_assignedArticle.usageNumbers.array
+                                ' Usage numbers are joined with ", " and no leading separator, so A1
+                                ' and B2 give "A1, B2"; an article with none gets an empty string.
+                                UN = UN & IIf(UN.Length = 0, u.usageNumber, ", " & u.usageNumber)
+                            Next
+                        End If
                         Result.Item(i).TecDocItem.UsageNumber = UN
                     End If
                 Next
