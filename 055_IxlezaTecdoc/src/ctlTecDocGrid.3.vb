@@ -232,6 +232,7 @@ Partial Public Class ctlTecDocGrid
             Dim fileData As Byte()
             fileData = response.data.array(0).docData
             memstream.Read(fileData, 0, fileData.Length)
+            memstream.Position = 0
             Dim decodedImage As System.Drawing.Image = System.Drawing.Image.FromStream(memstream)
             Dim retVal As System.Drawing.Image = New Bitmap(decodedImage)
             decodedImage.Dispose()
@@ -268,6 +269,7 @@ Partial Public Class ctlTecDocGrid
             Dim fileData As Byte()
             fileData = response.data.array(0).docData
             memstream.Read(fileData, 0, fileData.Length)
+            memstream.Position = 0
             Dim retVal As System.Drawing.Image = System.Drawing.Image.FromStream(memstream)
             ' The file goes into the temp folder, named from the part number with slashes and
             ' backslashes removed. The extension is the text after the last "/" of the document
