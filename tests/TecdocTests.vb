@@ -23,6 +23,7 @@ Public Class TecdocTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Value("DELETE FROM TECDOC_SearchHistory WHERE ID_User=@ID", 1)
+        Value("DELETE FROM TECDOC_ArticleDocuments WHERE DocId=N'90001'")
         Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt IN (SELECT ID FROM SKLAD_Produkty WHERE Kod_Zbozi=N'OF-NF101'); DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'OF-NF101'")
     End Sub
 
@@ -73,6 +74,28 @@ Public Class TecdocTests
             Tree.SelectedNode = Olejovy
             Application.DoEvents()
             Assert.Equal({"AD 7744", "NF 101"}, Numbers(Find(Of UltraGrid)(F, "IxleZaGrid1")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Search_ShowsTheArticlesPictureInItsRow()
+        ' NF 101 gets a picture; it has no usage numbers.
+        Dim Png As New IO.MemoryStream
+        Using B As New Drawing.Bitmap(7, 5)
+            B.Save(Png, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("INSERT INTO TECDOC_ArticleDocuments (DocId, ArticleId, DocTypeId, DocFileType, DocData) VALUES (N'90001', 90001, 1, N'image/png', @Data)", cn)
+            cm.Parameters.AddWithValue("@Data", Png.ToArray)
+            cm.ExecuteNonQuery()
+        End Using
+        Using F = Open()
+            Dim Row = SearchNumber(F, "optAnyNumber", "NF101").Rows.Cast(Of UltraGridRow).Single()
+            Dim Till = Now.AddSeconds(30)
+            Do Until Val(Row.Cells("IsDetailLoaded").Value & "") = 1 OrElse Now > Till
+                Application.DoEvents()
+            Loop
+            Assert.Equal(New Drawing.Size(7, 5), CType(Row.Cells("Image").Value, Drawing.Image).Size)
         End Using
     End Sub
 
