@@ -100,6 +100,20 @@ Public Class TecdocTests
     End Sub
 
     <Fact>
+    Public Sub SearchCar_AGroupExpandedAgainListsItsSubgroupsOnce()
+        Core.NETCore.Catalogs.Tecdoc.TecDocInterface.GetInterface.SearchCar(9101, 9201, 9301)
+        Using F = Open()
+            Dim Filtry = Find(Of UltraTree)(F, "ut_Sortimenty").Nodes.Cast(Of UltraTreeNode).Single()
+            Filtry.Expand()
+            Application.DoEvents()
+            Filtry.Collapse()
+            Filtry.Expand()
+            Application.DoEvents()
+            Assert.Equal({"Olejový filtr"}, Filtry.Nodes.Cast(Of UltraTreeNode).Select(Function(n) n.Text).ToArray)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Search_TheKindOfNumberDecidesWhichNumbersAreSearched()
         Using F = Open()
             Assert.Equal({"AD 7744", "NF 101"}, Numbers(SearchNumber(F, "optOENumber", "03L 115-562")))
