@@ -178,8 +178,6 @@ Public Class AddYearPlanSalesman
 
         Dim cm As New SqlClient.SqlCommand
         cm.Connection = Database.Connection
-        ' If this query throws, HandleErr reports the error and the function still returns True,
-        ' so the save goes ahead.
         Try
             ' Excluding the plan's own ID means that re-saving an existing plan for the same
             ' salesman and year is not reported as a duplicate.
@@ -196,6 +194,7 @@ Public Class AddYearPlanSalesman
             End If
         Catch ex As Exception
             HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Return False
         Finally
             Database.Close(cm)
         End Try
