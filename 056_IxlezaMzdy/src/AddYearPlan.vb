@@ -78,6 +78,7 @@ Public Class AddYearPlan
             cmt.ExecuteNonQuery()
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
+            DialogResult = Windows.Forms.DialogResult.None
         Finally : NETCore.Database.Close(cmt)
         End Try
     End Sub
@@ -126,6 +127,7 @@ Public Class AddYearPlan
             End If
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
+            Return False
         Finally : NETCore.Database.Close(cmt)
         End Try
 
@@ -134,12 +136,13 @@ Public Class AddYearPlan
 
     ''' <summary>
     ''' Ulozit only runs an UPDATE, so in new mode iID must already name a row. Closing with
-    ''' anything but OK deletes that row, and a failed validation keeps the form open.
+    ''' anything but OK deletes that row, and a failed validation or save keeps the form open.
     ''' </summary>
     Private Sub AddMonthPlan_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If DialogResult = Windows.Forms.DialogResult.None Then e.Cancel = True
             Else
                 e.Cancel = True
                 ' Cancelling alone leaves DialogResult at OK, which would make the modal dialog
