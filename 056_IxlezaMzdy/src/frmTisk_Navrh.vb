@@ -33,7 +33,7 @@ Public Class frmTisk_Navrh
                 Core.Printing.UI.GetList_Printers(CboTiskarna, "")
                 Application.DoEvents()
             End Try
-        Catch : End Try
+        Catch : Ixleza.Controls.UI.MsgboxTranslated(Err.Description, MsgBoxStyle.OkOnly, Nothing, "") : End Try
     End Sub
 
     Public Sub Print()
