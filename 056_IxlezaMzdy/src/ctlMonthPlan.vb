@@ -17,17 +17,16 @@ Public Class ctlMonthPlan
                                   "						LEFT JOIN v_Uzivatele_Jmeno ON v_Uzivatele_Jmeno.ID = BI_MonthPlan.CreationIDUser " & _
                                   "						LEFT JOIN PROVOZOVNY_CIS_Strediska Strediska ON Strediska.ID=BI_MonthPlan.ID_Stredisko " & _
                                   "ORDER BY		year desc , month desc "
+        Dim dt As SqlClient.SqlDataAdapter = Nothing
         Try
             Dim ds As New DataSet
-            Dim dt As SqlClient.SqlDataAdapter
             dt = New SqlClient.SqlDataAdapter(SQLString, Core.NETCore.Database.Connection)
             dt.Fill(ds, "dTables")
             grd.SetDataBinding(ds, "dTables")
-
-            Call Core.NETCore.Database.Close(dt)
         Catch MyEx As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(MyEx, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
+            Call Core.NETCore.Database.Close(dt)
 
             ' This runs in Finally so Edit and Delete match the selection even when loading fails.
             SetTlacitka()

@@ -32,10 +32,10 @@ Public Class ctlMonthPlanSalesman
                           "LEFT JOIN v_Uzivatele_Jmeno ON v_Uzivatele_Jmeno.ID = BI_MonthPlanSalesman.CreationIDUser 						" &
                           "LEFT JOIN v_Uzivatele_Jmeno Obchodnik ON Obchodnik.ID = BI_MonthPlanSalesman.ID_Salesman" & _
                           " ORDER BY		year desc , month desc "
+        Dim adp As SqlClient.SqlDataAdapter = Nothing
         Try
 
             Dim dsData As DataSet
-            Dim adp As SqlClient.SqlDataAdapter
             dsData = New DataSet
             adp = New SqlClient.SqlDataAdapter(s, NETCore.Database.Connection)
 
@@ -43,11 +43,10 @@ Public Class ctlMonthPlanSalesman
             ' The table name must match the one given to Fill.
             grd.SetDataBinding(dsData, "dTables")
 
-            Database.Close(adp)
-
         Catch ex As Exception
             Call ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
+            Database.Close(adp)
             ' Runs even when loading fails, so the buttons still follow the current selection.
             SetTlacitka()
         End Try

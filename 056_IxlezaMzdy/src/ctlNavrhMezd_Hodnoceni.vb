@@ -46,6 +46,7 @@ Public Class ctlNavrhMezd_Hodnoceni
         Core.NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.WaitCursor)
         Application.DoEvents()
 
+        Dim da1 As SqlClient.SqlDataAdapter = Nothing, da2 As SqlClient.SqlDataAdapter = Nothing
         Try
             Dim strQry, strQry2 As String
 
@@ -98,8 +99,8 @@ Public Class ctlNavrhMezd_Hodnoceni
                                         "   MZDY_Hodnoceni.ID_Hodnoceni=MZDY_CIS_Skupiny_Hodnoceni.ID "
 
             Dim dsTree As New DataSet
-            Dim da1 As New SqlClient.SqlDataAdapter(strQry, Database.Connection)
-            Dim da2 As New SqlClient.SqlDataAdapter(strQry2, Database.Connection)
+            da1 = New SqlClient.SqlDataAdapter(strQry, Database.Connection)
+            da2 = New SqlClient.SqlDataAdapter(strQry2, Database.Connection)
             ' Day 28 exists in every month, so the cutoff date is valid even in February. Each
             ' adapter has its own SelectCommand, so the parameters are added to both.
             da1.SelectCommand.Parameters.AddWithValue("@Vznik", DateSerial(AxFindBar1.UCTRok, AxFindBar1.UCTMesic, 28))
@@ -121,10 +122,11 @@ Public Class ctlNavrhMezd_Hodnoceni
             ' Binding to the parent table with the relation produces band 0 and band 1, which
             ' InitializeLayout relies on.
             Me.Grd.SetDataBinding(dsTree, "Tbl1")
-            Database.Close(da1)
-            Database.Close(da2)
         Catch ex As Exception
             UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            Database.Close(da1)
+            Database.Close(da2)
         End Try
 
         'zmena kurzoru -------------------------

@@ -10,6 +10,8 @@ Imports Core
 ''' </summary>
 Public Class ctlNavrhy
     Public Sub Nacist()
+        Dim da2 As SqlDataAdapter = Nothing
+        Dim da1 As SqlDataAdapter = Nothing
         Try
 
             Dim sRokSQL As String = "SELECT       Rok,                'Návrhy za rok : ' + convert(nvarchar(4),Rok) as RokLabel" _
@@ -22,8 +24,6 @@ Public Class ctlNavrhy
                            " ORDER BY       Rok , Mesic "
 
 
-            Dim da2 As SqlDataAdapter
-            Dim da1 As SqlDataAdapter
             Dim ds As New DataSet
             da1 = New SqlDataAdapter(sRokSQL, NETCore.Database.Connection)
             da2 = New SqlDataAdapter(sSQL, NETCore.Database.Connection)
@@ -37,11 +37,12 @@ Public Class ctlNavrhy
             ds.Tables("TblMesic").Columns("Datum").ReadOnly = True
             grd.SetDataBinding(ds, "TblRok")
             grd.Rows.ExpandAll(True)
-            NETCore.Database.Close(da1)
-            NETCore.Database.Close(da2)
             Set_Tlacitka()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        Finally
+            NETCore.Database.Close(da1)
+            NETCore.Database.Close(da2)
         End Try
     End Sub
     Private Sub Set_Tlacitka()

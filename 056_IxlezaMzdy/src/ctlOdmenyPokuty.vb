@@ -42,11 +42,13 @@ Public Class ctlOdmenyPokuty
             End If
 
             cmd = New SqlCommand(sSQL, Database.Connection)
-            Dim dtblSource As New DataTable
-            dtblSource.Load(cmd.ExecuteReader)
-            grd.DataSource = dtblSource
-
-            Database.Close(cmd)
+            Try
+                Dim dtblSource As New DataTable
+                dtblSource.Load(cmd.ExecuteReader)
+                grd.DataSource = dtblSource
+            Finally
+                Database.Close(cmd)
+            End Try
             If Not AxFindBar1.IsDifferentView Then
                 grd.DisplayLayout.PerformAutoResizeColumns(False, PerformAutoSizeType.None)
             End If

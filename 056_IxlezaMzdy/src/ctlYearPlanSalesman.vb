@@ -26,10 +26,10 @@ Public Class ctlYearPlanSalesman
             iAdapter = New SqlClient.SqlDataAdapter(sSQL, NETCore.Database.Connection)
             iAdapter.Fill(iDataSet, "dTables")
             grd.SetDataBinding(iDataSet, "dTables")
-            NETCore.Database.Close(iAdapter)
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         Finally
+            NETCore.Database.Close(iAdapter)
             ' This runs in Finally so the buttons match the selection even when loading fails.
             SetTlacitka()
         End Try

@@ -37,6 +37,8 @@ Public Class frmNavrhMezd
         UserInterface.MainForm.GetNew.SetCursor(Cursors.WaitCursor)
         Application.DoEvents()
 
+        Dim iAdapter1 As SqlClient.SqlDataAdapter = Nothing
+        Dim iAdapter2 As SqlClient.SqlDataAdapter = Nothing
         Try
 
             ' The two amount subqueries split detail rows by PomerovanoDny, 0 or 1, and sum each
@@ -90,8 +92,6 @@ Public Class frmNavrhMezd
                               " (SELECT MZDY_Navrhy_Polozky.ID FROM MZDY_Navrhy_Polozky JOIN v_UZIVATELE_Jmeno ON v_UZIVATELE_Jmeno.ID=MZDY_Navrhy_Polozky.ID_Osoba WHERE MZDY_Navrhy_Polozky.ID_Navrh=" & Me.iIDNavrh & ") DTBL ON DTBL.ID=MZDY_Navrhy_Polozky_Detaily.ID_Polozka"
 
 
-            Dim iAdapter1 As SqlClient.SqlDataAdapter
-            Dim iAdapter2 As SqlClient.SqlDataAdapter
             Dim iDataset As New DataSet
             iAdapter1 = New SqlClient.SqlDataAdapter(iSQL1, Database.Connection)
             iAdapter2 = New SqlClient.SqlDataAdapter(iSQL2, Database.Connection)
@@ -108,10 +108,6 @@ Public Class frmNavrhMezd
             Grd.SetDataBinding(iDataset, "Tbl1")
 
 
-            Database.Close(iAdapter1)
-            Database.Close(iAdapter2)
-
-
             Grd.DisplayLayout.PerformAutoResizeColumns(False, PerformAutoSizeType.None)
 
 
@@ -121,6 +117,9 @@ Public Class frmNavrhMezd
 
             UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
 
+        Finally
+            Database.Close(iAdapter1)
+            Database.Close(iAdapter2)
         End Try
 
         ' This runs after the Catch as well, so the cursor is reset even when loading fails.
