@@ -15,8 +15,8 @@ Public Class frmNavrhMezd_Pruvodce
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        Core.Periody.UI.SeznamRoku(Me.cboRok, Now.Year, False)
-        ' Preselects the previous month; in January, that is 12.
+        Core.Periody.UI.SeznamRoku(Me.cboRok, Now.Date.AddMonths(-1).Year, False)
+        ' Preselects the previous month; in January, that is 12 of the previous year.
         Core.Periody.UI.SeznamMesicu(Me.cboMesic, Now.Date.AddMonths(-1).Month, False, True)
 
         SetTlacitka()
