@@ -162,6 +162,7 @@ Public Class AX_DochazkaDetail
         If frm.DialogResult = Windows.Forms.DialogResult.OK Then
             NAcist()
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub Edit()
@@ -172,6 +173,7 @@ Public Class AX_DochazkaDetail
             If frm.DialogResult = Windows.Forms.DialogResult.OK Then
                 NAcist()
             End If
+            frm.Dispose()
         End If
     End Sub
 
@@ -203,6 +205,7 @@ Public Class AX_DochazkaDetail
 
         frmTisk.Nacist()
         frmTisk.ShowDialog()
+        frmTisk.Dispose()
 
         ' The print rows are removed only after the preview dialog closes; if anything before this
         ' throws, they stay in the table.
