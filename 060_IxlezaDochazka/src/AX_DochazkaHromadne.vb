@@ -209,6 +209,7 @@ Public Class AX_DochazkaHromadne
         If fs.DialogResult = Windows.Forms.DialogResult.OK Then
             Nacist()
         End If
+        fs.Dispose()
 
 
     End Sub
@@ -228,6 +229,7 @@ Public Class AX_DochazkaHromadne
         If fs.DialogResult = Windows.Forms.DialogResult.OK Then
             Nacist()
         End If
+        fs.Dispose()
 
 
     End Sub
