@@ -130,6 +130,26 @@ Public Class MzdyTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A salesman's month plan confirmed with no salesman chosen is not saved: the dialog stays
+    ''' open, and cancelling it then removes the row made for it.
+    ''' </summary>
+    <Fact>
+    Public Sub MZDY_PLAN_ASalesmansPlanWithoutTheSalesmanStaysOpen()
+        Dim Pocet = CInt(Value("SELECT count(*) FROM BI_MonthPlanSalesman"))
+        Using F As New frmNastaveniPlanu
+            F.Show()
+            Application.DoEvents()
+            WithDialogs(Sub() Click(Find(Of ctlMonthPlanSalesman)(F, "CtlMonthPlanSalesman1"), "Nová"),
+                        Sub(D)
+                            Find(Of UltraNumericEditor)(D, "nmCastka").Value = 1234567
+                            Find(Of Button)(D, "BtnOK").PerformClick()
+                            Find(Of Button)(D, "BtnStorno").PerformClick()
+                        End Sub)
+            Assert.Equal(Pocet, CInt(Value("SELECT count(*) FROM BI_MonthPlanSalesman")))
+        End Using
+    End Sub
+
     ''' <summary>A reward entered for the employee is listed with its kind and payout month.</summary>
     <Fact>
     Public Sub MZDY_ODMENYPOKUTY_EntersAReward()
