@@ -54,9 +54,9 @@ Public Class Kontrola_Nazvy
                 Rs = New Recordset
                 ' Any earlier mapping for this imported name is deleted first, so saving replaces
                 ' it and keeps one mapping per name.
-                Rs.Open("DELETE     CROSS_PD_Nazvy WHERE      Nazev_Original like '" & Replace(LstNazvy.Items.Item(Cnt).Text, "'", "''") & "' ", CurrentConnection.mdCurrent.ADO, 2, 3)
+                Rs.Open("DELETE     CROSS_PD_Nazvy WHERE      Nazev_Original = '" & Replace(LstNazvy.Items.Item(Cnt).Text, "'", "''") & "' ", CurrentConnection.mdCurrent.ADO, 2, 3)
 
-                Rs.Open("SELECT * from CROSS_PD_Nazvy WHERE      Nazev_Original like '" & Replace(LstNazvy.Items.Item(Cnt).Text, "'", "''") & "' AND            Nazev_Spravny like '" & Replace(LstNazvy.Items.Item(Cnt).SubItems(1).Text, "'", "''") & "' ", CurrentConnection.mdCurrent.ADO, 2, 3)
+                Rs.Open("SELECT * from CROSS_PD_Nazvy WHERE      Nazev_Original = '" & Replace(LstNazvy.Items.Item(Cnt).Text, "'", "''") & "' AND            Nazev_Spravny like '" & Replace(LstNazvy.Items.Item(Cnt).SubItems(1).Text, "'", "''") & "' ", CurrentConnection.mdCurrent.ADO, 2, 3)
                 If Rs.EOF Then
                     Rs.Close()
                     Rs.Open("SELECT * from CROSS_PD_Nazvy where ID=" & Database.NewID("CROSS_PD_Nazvy"), CurrentConnection.mdCurrent.ADO, 2, 3)
