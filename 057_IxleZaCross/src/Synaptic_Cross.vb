@@ -750,14 +750,14 @@ Public Class Synaptic_Cross
     End Sub
 
     ''' <summary>
-    ''' The checks run in order and stop at the first missing column. Bands without Vyrobce get
-    ''' neither placeholder nor colour, and bands without TypVyrobce get placeholders but no colour.
-    ''' The placeholder is written into the cell value, so export and any code reading Nazev or
-    ''' Vyrobce see it instead of an empty value.
+    ''' Bands without Vyrobce or TypVyrobce skip that column's check, so their rows still get the
+    ''' Nazev placeholder, and rows without TypVyrobce are black. The placeholder is written into
+    ''' the cell value, so export and any code reading Nazev or Vyrobce see it instead of an empty
+    ''' value.
     ''' </summary>
     Private Sub Grd_InitializeRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) Handles Grd.InitializeRow
         Try
-            If Trim(e.Row.Cells("Vyrobce").Value & "") = "" Then
+            If e.Row.Band.Columns.Exists("Vyrobce") AndAlso Trim(e.Row.Cells("Vyrobce").Value & "") = "" Then
                 e.Row.Cells("Vyrobce").Value = "<---<není>--->"
                 e.Row.Cells("Vyrobce").Appearance.ForeColor = Color.Gray
                 e.Row.Cells("Vyrobce").Appearance.TextHAlign = Infragistics.Win.HAlign.Center
@@ -770,7 +770,7 @@ Public Class Synaptic_Cross
             End If
 
 
-            Select Case Val(e.Row.Cells("TypVyrobce").Value & "")
+            Select Case If(e.Row.Band.Columns.Exists("TypVyrobce"), Val(e.Row.Cells("TypVyrobce").Value & ""), 0)
                 Case 1 : e.Row.Appearance.ForeColor = Color.RoyalBlue
                 Case 2 : e.Row.Appearance.ForeColor = Color.Green
                 Case Else : e.Row.Appearance.ForeColor = Color.Black
