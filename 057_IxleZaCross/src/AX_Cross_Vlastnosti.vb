@@ -83,6 +83,7 @@ Public Class AX_Cross_Vlastnosti
             If FrmVls.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Nacist_Vlastnosti()
             End If
+            FrmVls.Dispose()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
@@ -98,6 +99,7 @@ Public Class AX_Cross_Vlastnosti
             If FrmVls.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Nacist_Vlastnosti()
             End If
+            FrmVls.Dispose()
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
