@@ -274,12 +274,14 @@ Public Class Karta_Oem
                 ' -1 in the dialog's Tag means no brand was chosen, even if the dialog returned
                 ' OK.
                 If Val(Karta.Tag & "") = -1 Then
+                    Karta.Dispose()
                     Exit Sub
                 End If
                 txtVyrobce.Tag = Val(Karta.Tag & "")
                 txtVyrobce.Text = Core.NETCore.Prevodniky.Cross.NazevVyrobce(Val(Karta.Tag & ""))
 
             End If
+            Karta.Dispose()
         End If
     End Sub
 
