@@ -430,6 +430,7 @@ Public Class Synaptic_Cross_Replacing
                             If sProduktovaPol.ShowDialog = Windows.Forms.DialogResult.OK Then
                                 Nacist()
                             End If
+                            sProduktovaPol.Dispose()
                         End If
                     End If
                 ElseIf iIDSkupina > 0 Then
@@ -439,6 +440,7 @@ Public Class Synaptic_Cross_Replacing
                     If sProduktovaPol.ShowDialog = Windows.Forms.DialogResult.OK Then
                         Nacist()
                     End If
+                    sProduktovaPol.Dispose()
                 Else
                     Ixleza.Controls.UI.MsgboxTranslated("OE číslo není nastaveno.", MsgBoxStyle.Information)
                     Exit Sub
@@ -450,6 +452,7 @@ Public Class Synaptic_Cross_Replacing
                     If sProduktovaPol.ShowDialog = Windows.Forms.DialogResult.OK Then
                         Nacist()
                     End If
+                    sProduktovaPol.Dispose()
                 ElseIf iIDSkupina > 0 Then
                     Ixleza.Controls.UI.MsgboxTranslated("Nelze přidat skupinu pouze OE číslo.", MsgBoxStyle.Information)
                     Exit Sub
