@@ -243,6 +243,31 @@ Public Class CrossTests
     End Sub
 
     ''' <summary>
+    ''' A number in the search by properties finds the values within its tolerance: 10 ± 0.5 finds
+    ''' 9.7 and leaves 11.2 out.
+    ''' </summary>
+    <Fact>
+    Public Sub HledaniVlastnosti_NumberFindsValuesWithinTheTolerance()
+        Dim Sortiment = Insert("INSERT INTO SKLAD_CIS_Sortimenty (Nazev) VALUES (N'Kotouče test')")
+        Dim Tloustka = Insert("INSERT INTO SKLAD_CIS_Vlastnosti (Nazev, ID_Sortiment) VALUES (N'Tloušťka', @p0)", Sortiment)
+        Dim Thin = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, ID_Parent) VALUES (N'BR 600', 1, -1)")
+        Dim Thick = Insert("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, ID_Parent) VALUES (N'BR 601', 1, -1)")
+        Insert("INSERT INTO std_Vlastnosti_Produkty (ID_Produkt, ID_Vlastnost, Hodnota_Cislo) VALUES (@p0, @p1, 9.7)", Thin, Tloustka)
+        Insert("INSERT INTO std_Vlastnosti_Produkty (ID_Produkt, ID_Vlastnost, Hodnota_Cislo) VALUES (@p0, @p1, 11.2)", Thick, Tloustka)
+        Using F As New IxleZa.Cross.FrmHledaniVlastnosti
+            F.Show()
+            Find(Of UltraComboEditor)(F, "CboPodskupiny").Value = Sortiment
+            Find(Of UltraComboEditor)(F, "CboVlastnost_1").Value = Tloustka
+            Find(Of TextBox)(F, "TxtHodnota_1").Text = "10"
+            Find(Of UltraNumericEditor)(F, "nmTolerance_1").Value = 0.5
+            Find(Of Button)(F, "BtnHledat").PerformClick()
+            Dim Grd = Find(Of UltraGrid)(F, "Grd")
+            Assert.Equal(1, Grd.Rows.Count)
+            Assert.Equal("BR 600", Grd.Rows(0).Cells("Kod_Zbozi").Value)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' An OE number that is there already is not made again: with 'Přepsat názvy' its name is
     ''' overwritten by the file's.
     ''' </summary>
