@@ -198,8 +198,11 @@ Partial Public Class ctlCross
                     Dim iSqlcommand As New SqlClient.SqlCommand("UPDATE CROSS_Oem SET ID_Vyrobce=@ID_Vyrobce WHERE ID=@ID", Database.Connection)
                     iSqlcommand.Parameters.AddWithValue("@ID_Vyrobce", IDVyrobce)
                     iSqlcommand.Parameters.AddWithValue("@ID", grd.Selected.Rows(a).Cells("ID_Oem").Value)
-                    iSqlcommand.ExecuteNonQuery()
-                    Database.Close(iSqlcommand)
+                    Try
+                        iSqlcommand.ExecuteNonQuery()
+                    Finally
+                        Database.Close(iSqlcommand)
+                    End Try
                 End If
             Next
         Catch ex As Exception
