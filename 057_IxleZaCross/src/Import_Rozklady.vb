@@ -61,8 +61,10 @@ Public Class Import_Rozklady
     End Sub
 
     Private Sub StartTHR()
+        Dim Session As Integer
+        Dim Otevreno As Boolean = False
         Try
-            Dim Session As Integer = Core.NETCore.Import.ImportSessions.CreateSession("Import rokladů celků", "", CtlDataSource1.File)
+            Session = Core.NETCore.Import.ImportSessions.CreateSession("Import rokladů celků", "", CtlDataSource1.File)
 
             Dim Skupina As String = ""
             Dim Skupina2 As String = ""
@@ -73,6 +75,7 @@ Public Class Import_Rozklady
             Dim Cnt As Integer = 0
 
             CtlDataSource1.Reopen()
+            Otevreno = True
             While CtlDataSource1.Data.Read
                 ' Stop is checked once per row, before the row is read into fields. Both flags are
                 ' reset so a later Start begins clean.
@@ -127,6 +130,7 @@ Public Class Import_Rozklady
                 Cnt = Cnt + 1
             End While
 
+            Otevreno = False
             CtlDataSource1.Close()
 ' Reached both after the last row and after a stop, so the import session is always ended.
 Konec:
@@ -143,6 +147,14 @@ Konec:
 
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod())
+            If Otevreno Then
+                CtlDataSource1.Close()
+                Core.NETCore.Import.ImportSessions.EndSession(Session, "")
+            End If
+            Started = False
+            Stopped = False
+            SetProgress()
+            SetTlacitka()
         End Try
     End Sub
 
