@@ -311,7 +311,9 @@ Module mdi
         'overeni jestli uz jeden zaznam neni zadany
         rbl.Open("SELECT * from SKLAD_CIS_Nazvy where Nazev like '" & Replace(cNazev, "'", "''") & "'", ADO, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         If rbl.EOF = False Then
-            Return Val(rbl.Fields("ID").Value)
+            Dim IDNalezene As Integer = Val(rbl.Fields("ID").Value)
+            rbl.Close()
+            Return IDNalezene
         End If
         rbl.Close()
 
@@ -357,7 +359,9 @@ Module mdi
         'overeni jestli uz jeden zaznam neni zadany
         rbl.Open("SELECT * from SKLAD_CIS_Nazvy where Nazev like '" & Replace(cNazev, "'", "''") & "'", ADO, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         If rbl.EOF = False Then
-            Return Val(rbl.Fields("ID").Value)
+            Dim IDNalezene As Integer = Val(rbl.Fields("ID").Value)
+            rbl.Close()
+            Return IDNalezene
         End If
         rbl.Close()
 
@@ -537,6 +541,7 @@ Module mdi
         ' rename a name that already exists.
         rbl.Open("SELECT * from SKLAD_CIS_Nazvy where Nazev like '" & Replace(cNazev, "'", "''") & "'", ADO, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         If rbl.EOF = False Then
+            rbl.Close()
             Return cNazev
         End If
         rbl.Close()
@@ -591,6 +596,7 @@ Module mdi
         Dim rbl As New Recordset
         rbl.Open("SELECT * from CROSS_Vyrobci where Nazev like '" & Replace(cVyrobce, "'", "''") & "'", ADO, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         If rbl.EOF = False Then
+            rbl.Close()
             Return cVyrobce
         End If
         rbl.Close()
