@@ -163,6 +163,21 @@ Public Class CrossTests
     End Sub
 
     ''' <summary>
+    ''' 'Nový' makes the manufacturer's row before its dialog opens: a dialog closed by its close box,
+    ''' as by 'Storno', leaves no empty manufacturer behind.
+    ''' </summary>
+    <Fact>
+    Public Sub EditVyrobci_ClosingTheNewManufacturerDialogLeavesNoEmptyRow()
+        Using F As New IxleZa.Cross.Editor_Vyrobci
+            F.Show()
+            Application.DoEvents()
+            Dim Left = Find(Of IxleZa.Cross.AX_Cross_Vyrobci)(F, "AX_Cross_Vyrobci1")
+            Assert.True(WithDialog(Of IxleZa.Cross.Add_Vyrobce)(Sub() Click(Left, "Nový"), Sub(D) D.Close()))
+        End Using
+        Assert.Equal(0, CInt(Value("SELECT count(*) FROM CROSS_Vyrobci WHERE ID > @ID", Before("CROSS_Vyrobci"))))
+    End Sub
+
+    ''' <summary>
     ''' The breakdown import as MainForm's tool 'ImportRozklady' opens it, for an OE number as the
     ''' whole: each row names the OE number and its manufacturer, the part group with its brand and
     ''' the part's attribute; a row whose part group is unknown is skipped.
@@ -341,6 +356,27 @@ Public Class CrossTests
             Assert.True(Search(Core.Enums.MetodaHledani.Obsahuje, "5672"))
             Assert.False(Search(Core.Enums.MetodaHledani.PresnaShoda, "5672"))
             Assert.True(Search(Core.Enums.MetodaHledani.PresnaShoda, "9356724"))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The cross search by OE name ('OE název') finds a number by words of its name, spaces and all.
+    ''' </summary>
+    <Fact>
+    Public Sub CrossFind_ByOENameFindsANameOfSeveralWords()
+        Dim Maker = Insert("INSERT INTO CROSS_Vyrobci (Nazev, ID_Typ) VALUES (N'Seat test', 1)")
+        Dim Oem = Insert("INSERT INTO CROSS_Oem (OEM_Cislo, OEM_Cislo_EX1, ID_Vyrobce, Nazev_2) VALUES (N'5Q0 129 620', N'5Q0129620', @p0, N'Vzduchový filtr motoru')", Maker)
+        Using F As New IxleZa.Cross.FrmCross
+            F.Show()
+            Dim Ctl = Find(Of IxleZa.Cross.ctlCross)(F, "CtlCross1")
+            Find(Of UltraComboEditor)(Ctl, "cboRezim").Value = IxleZa.Cross.ctlCross.RezimyHledani.OENazev
+            Find(Of UltraComboEditor)(Ctl, "cboMetoda").Value = Core.Enums.MetodaHledani.Obsahuje
+            Dim Txt = Find(Of Ixleza.Controls.ITextEditor)(Ctl, "txtHledani")
+            Txt.Text = "filtr motoru"
+            Txt.OnEditorButtonClick(Txt.ButtonsRight("Find"))
+            Dim Grd = Find(Of UltraGrid)(Ctl, "grd")
+            WaitFor(Function() Grd.Rows.Count > 0)
+            Assert.NotNull(RowOf(Grd, "ID_Oem", Oem))
         End Using
     End Sub
 End Class
