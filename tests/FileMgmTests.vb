@@ -223,4 +223,35 @@ Public Class FileMgmTests
             Assert.Equal("-2", CType(Tree(F).GetNodeByKey(CStr(ID)).Parent, UltraTreeNode).Key)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SubfolderWithADescriptionIsListedWithIt()
+        Using F = Open()
+            NewFolder(F)
+            Tool(F, "FoldersView1", "Nová složka")
+            Dim Child = CInt(Tree(F).SelectedNodes(0).Key)
+            Value("UPDATE FILES_Slozky SET Popis='Smlouvy 2024' WHERE ID=@ID", Child)
+            Dim Messages As New List(Of String)
+            Using CloseBoxes(Messages)
+                ' Opening the parent lists its subfolder with the description beside it.
+                SelectFolder(F, CInt(CType(Tree(F).GetNodeByKey(CStr(Child)).Parent, UltraTreeNode).Key))
+            End Using
+            Assert.Empty(Messages)
+            Dim Item = List(F).Items.Cast(Of UltraListViewItem).Single()
+            Assert.Equal("Smlouvy 2024", Item.SubItems("Popis").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FolderDraggedOntoAnotherMovesUnderIt()
+        Using F = Open()
+            Dim A = NewFolder(F)
+            Dim B = Tree(F).GetNodeByKey(CStr(NewFolder(F)))
+            SelectFolder(F, A)
+            Dim At = Tree(F).PointToScreen(New Drawing.Point(B.Bounds.X + 2, B.Bounds.Y + B.Bounds.Height \ 2))
+            Dim Data As New DataObject(Tree(F).SelectedNodes)
+            GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tree(F), {New DragEventArgs(Data, 0, At.X, At.Y, DragDropEffects.Move, DragDropEffects.Move)})
+            Assert.Same(B, Tree(F).GetNodeByKey(CStr(A)).Parent)
+        End Using
+    End Sub
 End Class
