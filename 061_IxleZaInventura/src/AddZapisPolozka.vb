@@ -10,6 +10,7 @@ Public Class AddZapisPolozka
     Private iIDInventura As Integer = -1
     Private iIDPozice As Integer = -1
     Private AddNewMode As Boolean = False
+    Private bChybaUlozeni As Boolean = False
 
     Friend WithEvents Polozka_Produkt1 As New Core.NETCore.Produkty.ActiveXControls.Polozka_Produkt With {.Name = "Polozka_Produkt1", .GetPodprodukt = True, .ProductLabel = "Produkt", .Dock = DockStyle.Top}
     Friend WithEvents Nm_mnozstvi_Zapis As New TextBox With {.Name = "Nm_mnozstvi_Zapis", .Dock = DockStyle.Top}
@@ -67,6 +68,7 @@ Public Class AddZapisPolozka
         Dim c As New SqlClient.SqlCommand("UPDATE INVENTURA_Zapis SET ID_Inventura=@Inventura, ID_Produkt=@Produkt, ID_Podprodukt=@Podprodukt, Mnozstvi=@Mnozstvi, " &
                                           "Mnozstvi_Zapis=@Mnozstvi_Zapis, ID_SkladKarta=@Karta, ID_Pozice=@Pozice, Datum=GetDate(), ID_Uzivatel=@Uzivatel, Poznamka=@Poznamka, " &
                                           "Cena_MJ_Skladova=@Cena WHERE ID=@ID", NETCore.Database.Connection)
+        bChybaUlozeni = False
         Try
             c.Parameters.AddWithValue("@Inventura", iIDInventura)
             c.Parameters.AddWithValue("@Produkt", Polozka_Produkt1.IDSkupina)
@@ -81,6 +83,7 @@ Public Class AddZapisPolozka
             c.Parameters.AddWithValue("@ID", iID)
             c.ExecuteNonQuery()
         Catch ex As Exception
+            bChybaUlozeni = True
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod())
         Finally
             NETCore.Database.Close(c)
@@ -115,6 +118,7 @@ Public Class AddZapisPolozka
         Select Case Me.DialogResult
             Case DialogResult.OK, DialogResult.Retry
                 If ValidateForm() Then Ulozit() Else e.Cancel = True
+                If bChybaUlozeni Then e.Cancel = True
             Case Else
                 If AddNewMode Then NETCore.Database.DeleteRecord("INVENTURA_Zapis", iID)
         End Select
