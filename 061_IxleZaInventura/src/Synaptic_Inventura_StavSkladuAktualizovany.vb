@@ -490,7 +490,7 @@ Public Class Synaptic_Inventura_StavSkladuAktualizovany
                 ' The inner query numbers all cards (max + ROW_NUMBER) and the outer query folds
                 ' them per group ID_Produkt, keeping the largest of those IDs. The price is the
                 ' quantity-weighted FIFO price: 2 pcs at 10 and 3 pcs at 20 give (20 + 60) / 5 =
-                ' 16. A group whose quantities sum to zero makes the division fail.
+                ' 16. A group whose quantities sum to zero gets the price 0.
                 objKmd.CommandText = "INSERT INTO INVENTURA_SkladAC " & _
                                      "           ( " & _
                                      "                        ID, " & _
@@ -510,7 +510,7 @@ Public Class Synaptic_Inventura_StavSkladuAktualizovany
                                      "					-1, " & _
                                      "					sum(isnull(Mnozstvi,0.00)) as Mnozstvi, " & _
                                      "					GetDate(), " & _
-                                     "					sum(isnull(Mnozstvi,0.0) * isnull(FIFO_Cena,0.0))/SUM(isnull(Mnozstvi,0.0))  " & _
+                                     "					isnull(sum(isnull(Mnozstvi,0.0) * isnull(FIFO_Cena,0.0))/NULLIF(SUM(isnull(Mnozstvi,0.0)),0),0.0)  " & _
                                      "FROM			(SELECT		(SELECT isnull(MAX(ID),0) as ID FROM INVENTURA_SkladAC) + radek.ROWID as ID, " & _
                                      "					" & iIDInventura & " as ID_Inventura, " & _
                                      "					SKLAD_Produkty.ID_Parent as ID_Produkt, " & _
