@@ -335,16 +335,21 @@ Public Class Synaptic_Inventura_StavSkladuAktualizovany
                         ' Each selected row is deleted by its own statement. The command is
                         ' reused, so Parameters.Clear is needed or a second @ID would be added.
                         ' Rows deleted before a failure stay deleted.
-                        For i = 0 To Grd.Selected.Rows.Count - 1
-                            objKmd.CommandText = "DELETE    " & _
-                                                 " INVENTURA_SkladAC " & _
-                                                 " WHERE  INVENTURA_SkladAC.ID= @ID"
-                            objKmd.Parameters.Clear()
-                            objKmd.Parameters.AddWithValue("@ID", Grd.Selected.Rows(i).Cells("ID").Value)
-                            objKmd.ExecuteNonQuery()
+                        Try
+                            For i = 0 To Grd.Selected.Rows.Count - 1
+                                objKmd.CommandText = "DELETE    " & _
+                                                     " INVENTURA_SkladAC " & _
+                                                     " WHERE  INVENTURA_SkladAC.ID= @ID"
+                                objKmd.Parameters.Clear()
+                                objKmd.Parameters.AddWithValue("@ID", Grd.Selected.Rows(i).Cells("ID").Value)
+                                objKmd.ExecuteNonQuery()
 
-                        Next i
-                        Core.NETCore.Database.Close(objKmd)
+                            Next i
+                        Finally
+                            Core.NETCore.Database.Close(objKmd)
+                            Me.Cursor = System.Windows.Forms.Cursors.Default
+                            Core.NETCore.UserInterface.MainForm.GetNew.SetCursor(System.Windows.Forms.Cursors.Default)
+                        End Try
                         Nacist()
                     Else
                         MsgboxTranslated("K odstranění položek musíte být členem skupiny supervisor.", vbInformation + MsgBoxStyle.OkOnly, Nothing, "")
@@ -389,8 +394,13 @@ Public Class Synaptic_Inventura_StavSkladuAktualizovany
                             ' hours.
                             Cm.CommandTimeout = 600000
 
-                            Cm.ExecuteNonQuery()
-                            Core.NETCore.Database.Close(Cm)
+                            Try
+                                Cm.ExecuteNonQuery()
+                            Finally
+                                Core.NETCore.Database.Close(Cm)
+                                Me.Cursor = System.Windows.Forms.Cursors.Default
+                                Core.NETCore.UserInterface.MainForm.GetNew.SetCursor(System.Windows.Forms.Cursors.Default)
+                            End Try
 
                             Nacist()
 
@@ -420,7 +430,7 @@ Public Class Synaptic_Inventura_StavSkladuAktualizovany
 
 
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
 
     End Sub
