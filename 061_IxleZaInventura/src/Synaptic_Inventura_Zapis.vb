@@ -427,8 +427,13 @@ Public Class Synaptic_Inventura_Zapis
                         ' CommandTimeout is in seconds, so 600000 is about 6.9 days. A long
                         ' revaluation is not cut off.
                         Cmd.CommandTimeout = 600000
-                        Cmd.ExecuteNonQuery()
-                        Core.NETCore.Database.Close(Cmd)
+                        Try
+                            Cmd.ExecuteNonQuery()
+                        Finally
+                            Core.NETCore.Database.Close(Cmd)
+                            Me.Cursor = Cursors.Default
+                            Core.NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.Default)
+                        End Try
                     Else
                         Ixleza.Controls.UI.MsgboxTranslated("K ocenění položke musíte být členem skupiny supervisor.", MsgBoxStyle.Information)
                     End If
@@ -442,7 +447,7 @@ Public Class Synaptic_Inventura_Zapis
                 Case "Aktualizovat" : Nacist()
             End Select
         Catch ex As Exception
-
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
