@@ -796,6 +796,7 @@ Public Class Synaptic_Inventura_PrijemVydej
                      "FROM          INVENTURA_MP " & _
                      "              JOIN " & _
                      "              (SELECT ID , ID_Produkt FROM SKLAD_Karty WHERE ID_Sklad=" & iIDSklad & ") SkladKarty ON SkladKarty.ID_Produkt=INVENTURA_MP.ID_Produkt " & _
+                     "WHERE         INVENTURA_MP.ID_Inventura=" & iIDInvnetura & " " & _
                      "              "
 
             End If
