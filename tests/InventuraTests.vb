@@ -302,4 +302,68 @@ Public Class InventuraTests
             Value("DELETE FROM OBROLIN_PrintSpooler WHERE ID_Report=@ID; DELETE FROM PRINT_Report WHERE ID=@ID", IDReport)
         End Try
     End Sub
+    <Fact>
+    Public Sub INVENTURA_GroupWhoseStockCancelsOutIsTakenAtPriceZero()
+        ' A second product of the group is 10 below zero, so the group holds 10 - 10 = 0.
+        Dim IDProdukt2 = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, ID_Dodavatel) VALUES (2, @ID, N'" & Kod & "-E', -1) SELECT SCOPE_IDENTITY()", IDSkupina))
+        Dim IDKarta2 = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, -10, 5) SELECT SCOPE_IDENTITY()", IDProdukt2))
+        Try
+            Using F = Open()
+                Nova(F, Sub(Dlg)
+                            CType(Find(Of Control)(Dlg, "optPoSkupinach"), RadioButton).Checked = True
+                            Klik(Find(Of Control)(Dlg, "btnAccept"))
+                        End Sub)
+                Dim ID = CInt(Value("SELECT max(ID) FROM INVENTURA"))
+                Assert.Equal("0|0", CStr(Value("SELECT CAST(Mnozstvi AS varchar) + '|' + CAST(Cena_MJ_Skladova AS varchar) FROM INVENTURA_Sklad WHERE ID_Inventura=@ID AND ID_Produkt=" & IDSkupina, ID)))
+            End Using
+        Finally
+            Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", IDKarta2)
+        End Try
+    End Sub
+    <Fact>
+    Public Sub INVENTURA_EditedGroupEntryKeepsItsStockPrice()
+        Using F = Open()
+            Dim Inv = Nova(F, Sub(Dlg)
+                                  CType(Find(Of Control)(Dlg, "optPoSkupinach"), RadioButton).Checked = True
+                                  Klik(Find(Of Control)(Dlg, "btnAccept"))
+                              End Sub)
+            Dim ID = CInt(Value("SELECT max(ID) FROM INVENTURA"))
+            ' 8 counted by the group's number, at 12 a piece.
+            Dim Zapisy = Find(Of Synaptic_Inventura_Zapis)(Inv, "Synaptic_Inventura_Zapis1")
+            Dialogs(Sub() Tool(Zapisy, "Nový"),
+                    Sub(Dlg)
+                        Dim Skupina = Find(Of Core.ctlProductGroup)(Dlg, "CtlProductGroup1")
+                        Skupina.GroupCode = Kod
+                        Skupina.Hledat()
+                        Find(Of Control)(Dlg, "Nm_mnozstvi_Zapis").Text = "8"
+                        Find(Of Control)(Dlg, "txtSkladovaCena").Text = "12"
+                        Klik(Find(Of Control)(Dlg, "BtnOK"))
+                    End Sub)
+            Assert.Equal(12.0, CDbl(Value("SELECT Cena_MJ_Skladova FROM INVENTURA_Zapis WHERE ID_Inventura=@ID", ID)))
+            ' Opened again and confirmed as it is: the price stays.
+            Find(Of UltraGrid)(Zapisy, "Grd").Rows(0).Selected = True
+            Dialogs(Sub() Tool(Zapisy, "Upravit"), Click("BtnOK"))
+            Assert.Equal(12.0, CDbl(Value("SELECT Cena_MJ_Skladova FROM INVENTURA_Zapis WHERE ID_Inventura=@ID", ID)))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub INVENTURA_LoadedDifferencesLeaveOtherInventoriesCards()
+        ' A closed inventory of warehouse 2 holds a line of the product on that warehouse's card.
+        Dim IDKarta2 = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (2, @ID, 0, 25) SELECT SCOPE_IDENTITY()", IDProdukt))
+        Dim Jina = CInt(Value("SELECT isnull(max(ID),0) + 1 FROM INVENTURA"))
+        Value("INSERT INTO INVENTURA (ID, ID_Sklad, Uzavreno) VALUES (@ID, 2, 1)", Jina)
+        Value("INSERT INTO INVENTURA_MP (ID_Inventura, ID_Skupina, ID_Produkt, ID_SkladKarta, Mnozstvi, ID_Stav) VALUES (@ID, " & IDSkupina & ", " & IDProdukt & ", " & IDKarta2 & ", -1, 1)", Jina)
+        Try
+            Using F = Open()
+                Dim ID As Integer
+                Dim Inv = Sectena(F, "7", ID)
+                Klik(Find(Of Control)(Find(Of Synaptic_Inventura_PrijemVydej)(Inv, "Synaptic_Inventura_PrijemVydej1"), "btnNacteni"))
+                Assert.Equal(IDKarta, CInt(Value("SELECT ID_SkladKarta FROM INVENTURA_MP WHERE ID_Inventura=@ID", ID)))
+                Assert.Equal(IDKarta2, CInt(Value("SELECT ID_SkladKarta FROM INVENTURA_MP WHERE ID_Inventura=@ID", Jina)))
+            End Using
+        Finally
+            Value("DELETE FROM INVENTURA_MP WHERE ID_Inventura=@ID; DELETE FROM INVENTURA WHERE ID=@ID", Jina)
+            Value("DELETE FROM SKLAD_Karty WHERE ID=@ID", IDKarta2)
+        End Try
+    End Sub
 End Class
