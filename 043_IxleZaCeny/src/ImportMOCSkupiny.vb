@@ -296,7 +296,6 @@ Konec:
             NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
             If SessionActive Then
                 Try
-                    Import.DifferencialDatabase.ClearDifferentialDatabase(IDSession)
                     Import.ImportSessions.EndSession(IDSession, txtResults.Text)
                 Catch ex2 As Exception
                     NETCore.UI.ErrorHandler.HandleErr(ex2, System.Reflection.MethodBase.GetCurrentMethod)
