@@ -7,7 +7,6 @@ Public Class Add_Auto_Polozka
 
     Public AddNewMode As Boolean = False
     Public i_ID_Doprava As Integer = -1
-    Private m_Ulozeno As Boolean = False
 
     Public Sub New()
 
@@ -47,9 +46,8 @@ Public Class Add_Auto_Polozka
         End Try
     End Sub
 
-    Public Sub Ulozit()
+    Public Function Ulozit() As Boolean
 
-        m_Ulozeno = False
         Dim cmd As New SqlClient.SqlCommand()
         cmd.Connection = NETCore.Database.Connection
 
@@ -58,20 +56,20 @@ Public Class Add_Auto_Polozka
             ' saved with -1.
             cmd.CommandText = "UPDATE AUTOMAT_Polozky_Dopravy SET ID_Produkt=" & Synaptic_Vydej_Sluzba1.p_SluzbaID & ", ID_Doprava=" & i_ID_Doprava & ", Cena_MJ=" & NETCore.Database.cSQLnum(nmeCenaMJ.Value) & ", Mnozstvi=" & NETCore.Database.cSQLnum(nmeMnozstvi.Value) & " WHERE ID = " & Val(Me.Tag)
             cmd.ExecuteNonQuery()
-            m_Ulozeno = True
+            Return True
 
         Catch ex As Exception
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod)
         Finally
             NETCore.Database.Close(cmd)
         End Try
+        Return False
 
-    End Sub
+    End Function
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         ' Ulozit reports its own errors and does not rethrow, so the dialog stays open when the
         ' save fails.
-        Ulozit()
-        If Not m_Ulozeno Then
+        If Not Ulozit() Then
             Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If

@@ -7,7 +7,6 @@ Imports Ixleza
 
 Public Class Add_Doprava
     Public AddNewMode As Boolean = False
-    Private m_Ulozeno As Boolean = False
 
     Public Sub Nacist()
 
@@ -42,10 +41,9 @@ Public Class Add_Doprava
 
     End Sub
 
-    Public Sub Ulozit()
+    Public Function Ulozit() As Boolean
 
         ' Aktualizovat
-        m_Ulozeno = False
         Dim CommandSQL As New SqlClient.SqlCommand
         CommandSQL.Connection = Database.Connection
 
@@ -62,20 +60,20 @@ Public Class Add_Doprava
             CommandSQL.Parameters.AddWithValue("@SkupinaID", CboSkupina.SelectedItem.DataValue)
             CommandSQL.Parameters.AddWithValue("@ID", Val(Tag))
             CommandSQL.ExecuteNonQuery()
-            m_Ulozeno = True
+            Return True
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             Database.Close(CommandSQL)
         End Try
+        Return False
 
-    End Sub
+    End Function
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         ' Ulozit handles its own errors, so the dialog stays open when the save fails.
-        Ulozit()
-        If Not m_Ulozeno Then
+        If Not Ulozit() Then
             DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If

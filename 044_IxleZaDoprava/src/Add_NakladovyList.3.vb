@@ -13,12 +13,9 @@ Partial Public Class Add_NakladovyList
 
     'Vlastnosti tridy    
 
-    Private bUlozeno As Boolean
+    Public Function Ulozit() As Boolean
 
-    Public Sub Ulozit()
-
-        bUlozeno = False
-        If ValidateForm() = False Then Exit Sub
+        If ValidateForm() = False Then Return False
         'Deklarace databazovych objektu  
         Dim cmd As New SqlClient.SqlCommand
 
@@ -113,10 +110,9 @@ Partial Public Class Add_NakladovyList
             ' Spusteni jednotlivych SQL prikazu
             cmd.CommandText = sSQL
             cmd.ExecuteNonQuery()
-            bUlozeno = True
 
 
-            Exit Sub
+            Return True
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
@@ -125,9 +121,10 @@ Partial Public Class Add_NakladovyList
             Database.Close(cmd)
 
         End Try
+        Return False
 
 
-    End Sub
+    End Function
 
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
@@ -157,8 +154,7 @@ Partial Public Class Add_NakladovyList
         Select Case Me.DialogResult
             Case DialogResult.OK
                 If ValidateForm() = True Then
-                    Ulozit()
-                    If bUlozeno = False Then e.Cancel = True
+                    If Ulozit() = False Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
