@@ -100,8 +100,7 @@ Public Class ctlProvozovny
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         Finally
-            If sqldtr IsNot Nothing Then sqldtr.Close()
-            If sqlcmd IsNot Nothing Then Database.Close(sqlcmd)
+            If sqlcmd IsNot Nothing Then Database.Close(sqldtr, sqlcmd)
             ' Runs even when loading fails, so Edit and Delete always match the grid's selection.
             Set_Tlacitka()
         End Try
