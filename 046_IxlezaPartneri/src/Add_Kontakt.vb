@@ -8,7 +8,6 @@ Public Class Add_Kontakt
   Dim iIDTypKarty As AX_Kontakty_Telefony.cnt_TypKarty = AX_Kontakty_Telefony.cnt_TypKarty.cnt_KartaFirmy 'ID typu karty zákazníka
   Dim iAddNewMode As Boolean = False 'příznak, že se jedná o přídání nového kontaktu
   Dim Loaded As Boolean = False
-  Dim Ulozeno As Boolean = False 'příznak, že poslední uložení proběhlo
 
   ''' <summary>
   ''' Nacist runs before Loaded is set, so value changes raised while the combos are filled do not
@@ -159,8 +158,7 @@ Public Class Add_Kontakt
   ''' The saved type follows the same rule as SetButtonLayout: the detailed type when the base type
   ''' is below 1, else the base type.
   ''' </summary>
-  Sub Ulozit()
-    Ulozeno = False
+  Function Ulozit() As Boolean
     Try
       Dim KontaktTyp As Integer = -1
 
@@ -200,19 +198,19 @@ Public Class Add_Kontakt
           sqlSelect.ExecuteNonQuery()
           Database.Close(sqlSelect)
       End Select
-      Ulozeno = True
+      Return True
     Catch ex As Exception
       ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod())
+      Return False
     End Try
 
-  End Sub
+  End Function
 
   Private Sub BtnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnOK.Click
 
     ' Ulozit handles its own errors and does not rethrow; after a failed save the dialog stays
     ' open.
-    Ulozit()
-    If Not Ulozeno Then Exit Sub
+    If Not Ulozit() Then Exit Sub
 
     ' DialogResult must be OK before Close so FormClosing keeps the newly added record.
     Me.DialogResult = Windows.Forms.DialogResult.OK
