@@ -21,7 +21,6 @@ Public Class FrmEDILoginStrediska
 
     Dim iIDPartner As Integer = -1
     Dim iAddNewMode As Boolean = False
-    Dim bUlozeno As Boolean = False
 
     Private Sub Nacist()
         Dim cmd As New SqlCommand
@@ -97,9 +96,8 @@ Public Class FrmEDILoginStrediska
     End Sub
 
 
-    Private Sub Ulozit()
+    Private Function Ulozit() As Boolean
         Dim cmd As New SqlCommand
-        bUlozeno = False
 
         Try
             cmd.CommandText = "UPDATE SYSTEM_Kontakty_EDISettings SET " &
@@ -114,16 +112,17 @@ Public Class FrmEDILoginStrediska
             cmd.Parameters.AddWithValue("@Pass", txtWEB2Pass.Text)
             cmd.Connection = Core.NETCore.Database.Connection
             cmd.ExecuteNonQuery()
-            bUlozeno = True
+            Return True
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Return False
 
         Finally
             Core.NETCore.Database.Close(cmd)
 
         End Try
-    End Sub
+    End Function
 
     Private Function Verify() As Boolean
         ' The placeholder item has DataValue -1. SelectedItem is never empty because
@@ -170,8 +169,7 @@ Public Class FrmEDILoginStrediska
 
     Private Sub BtnOK_Click(sender As System.Object, e As System.EventArgs) Handles BtnOK.Click
         If Verify() Then
-            Ulozit()
-            If Not bUlozeno Then Exit Sub
+            If Not Ulozit() Then Exit Sub
             ' Set to OK before Close so the FormClosing handler keeps the newly added row instead
             ' of deleting it.
             DialogResult = Windows.Forms.DialogResult.OK
