@@ -15,7 +15,6 @@ Public Class BankovniUcty_edit
 #Region "Declarations"
     Private iIDKontakt As Integer = -1
     Dim AddNewMode As Boolean = False
-    Private bUlozeno As Boolean = False
 #End Region
 
 #Region "Constructor"
@@ -98,12 +97,11 @@ Public Class BankovniUcty_edit
 
 #Region "Uložení dat"
     ''' <summary> Procedura pro uložení dat. </summary>
-    Public Sub Ulozit()
+    Public Function Ulozit() As Boolean
         Dim cmd As SqlCommand
         Dim iHlavni, iOvereny As Integer
         Dim iTypUctu As Integer
         Dim tran As SqlTransaction = Nothing
-        bUlozeno = False
         Try
             tran = Database.Connection.BeginTransaction()
             If Me.ChkHlavni.Checked Then
@@ -160,12 +158,13 @@ Public Class BankovniUcty_edit
             cmd.ExecuteNonQuery()
             tran.Commit()
             Database.Close(cmd)
-            bUlozeno = True
+            Return True
         Catch ex As Exception
             If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             Call Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub Add_BankUcet_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyClass.Closing
         Select Case Me.DialogResult
@@ -173,8 +172,7 @@ Public Class BankovniUcty_edit
                 ' A failed validation cancels the close, so the dialog stays open. Errors inside
                 ' Ulozit are reported and also keep the dialog open.
                 If ValidateForm() Then
-                    Ulozit()
-                    If Not bUlozeno Then e.Cancel = True
+                    If Not Ulozit() Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
