@@ -8,7 +8,6 @@ Imports Core.NETCore.UI
 Public Class frmAddBonusUsing
     Private iIDPartner As Integer
     Private iAddNewMode As Boolean = False
-    Private bUlozeno As Boolean = False
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
@@ -56,10 +55,9 @@ Public Class frmAddBonusUsing
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
-    Private Sub Ulozit()
+    Private Function Ulozit() As Boolean
         Dim sSQL As String
 
-        bUlozeno = False
         Try
             ' User and date are written only for new entries, so editing keeps the original user
             ' and time. ID_Document is always set to -1.
@@ -74,12 +72,13 @@ Public Class frmAddBonusUsing
 
             Dim oCmd As New System.Data.SqlClient.SqlCommand(sSQL, Database.Connection)
             oCmd.ExecuteNonQuery()
-            bUlozeno = True
+            Return True
 
         Catch ex As Exception
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Return False
         End Try
-    End Sub
+    End Function
     Private Function ValidateForm() As Boolean
         ' Only zero is rejected. Negative values pass, since the editor allows them.
         If nmPoints.Value = 0 Then
@@ -103,9 +102,8 @@ Public Class frmAddBonusUsing
     Private Sub frmAddBonusUsing_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
-                Ulozit()
                 ' Keeps the dialog open when the save did not succeed.
-                If Not bUlozeno Then e.Cancel = True
+                If Not Ulozit() Then e.Cancel = True
             Else
                 ' Keeps the dialog open so the user can correct the input.
                 e.Cancel = True
