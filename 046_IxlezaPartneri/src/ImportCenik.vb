@@ -268,10 +268,6 @@ Public Class ImportCenik
                 End If
             End While
 
-            ' The data source is closed here on the normal path. After a Stop in the loop or an
-            ' error, the Finally below closes it.
-            Me.CtlDataSource1.Close()
-
             Me.txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " : " & "Ukončen import diferenční databáze" & vbCrLf)
             Application.DoEvents()
 
