@@ -269,8 +269,6 @@ Public Class ImportMinicross
                 i = i + 1
             End While
 
-            CtlDataSource1.Close()
-
             txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " : Ukončen import diferenční databáze" & vbNewLine)
             Application.DoEvents()
             txtResults.AppendText("---------------------------------------------------------------------" & vbNewLine)
