@@ -191,8 +191,6 @@ Public Class frmPriceListEPImport
 
             End While
 
-            CtlDataSource1.Close()
-
 
             txtResults.AppendText(Format(Now, "dd.MM.yyyy HH:mm:ss") & " : " & "Ukončen import diferenční databáze" & vbNewLine)
             Application.DoEvents()
