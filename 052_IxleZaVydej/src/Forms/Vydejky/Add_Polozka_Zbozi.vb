@@ -19,7 +19,6 @@ Public Class Add_Polozka_Zbozi
     Private iReadOnly As Boolean = False
     Private iReadOnlyMsg As String = ""
     Private OriginValue As Double = 0
-    Private iPrijmuto As Boolean = False
     Private iUlozitChyba As Boolean = False
 
     Public Sub New(ByVal ID As Integer, ByVal IDVydejka As Integer, ByVal IDMena As Integer, ByVal IDKontakt As Integer, _
@@ -64,13 +63,13 @@ Public Class Add_Polozka_Zbozi
             chkVzdyPravidlem.Enabled = False
         Else
             CtlCeny1.Enabled = True
-            If Not iPrijmuto Then InfoLabel1.ResetInfoText()
+            If Not CtlProductGroup1.isReadOnly Then InfoLabel1.ResetInfoText()
 
             BtnOK.Enabled = True
             BtnRetry.Enabled = True
             BtnPredkontace.Enabled = True
             BtnCleneniDPH.Enabled = True
-            If Not iPrijmuto Then nmCenaNakupni.Enabled = True
+            If Not CtlProductGroup1.isReadOnly Then nmCenaNakupni.Enabled = True
             btnNacenitRC.Enabled = True
             cboRefCena.Enabled = True
             chkVzdyPravidlem.Enabled = True
@@ -129,7 +128,6 @@ Public Class Add_Polozka_Zbozi
                 ' A line already received into stock keeps its product, receipt flag and purchase
                 ' price locked.
                 If Val(dr("PrijmutoNaSklad") & "") = 1 Then
-                    iPrijmuto = True
                     CtlProductGroup1.isReadOnly = True
                     InfoLabel1.SetInfoText(Translator.LocalizedString(1162), Me.Height) 'nelze editovat
                     chkMinusem.Enabled = False
