@@ -30,8 +30,6 @@ Public Class ctlCompanyPlan
         If IDPartner < 1 Then Exit Sub
 
         If bg.IsBusy Then
-            bg.WorkerSupportsCancellation = True
-            bg.CancelAsync()
             bg = New BackgroundWorker()
         End If
 
