@@ -225,6 +225,7 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
         Core.NETCore.UserInterface.MainForm.GetNew.SetCursor(Cursors.WaitCursor)
         Application.DoEvents()
         Dim objednavkyReader As SqlClient.SqlDataReader = Nothing
+        Dim SQLObjednavky As SqlCommand = Nothing
         Try
             ' The list is rebuilt from scratch, so orders checked earlier lose their checks
             ' whenever RO is entered again or the centre filter changes.
@@ -234,7 +235,7 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
             ' are read. The LEFT JOIN keeps orders without items; their Pocet is NULL and shows as
             ' "Položky: 0". A non-empty note is appended, so order "OB-17" with note "urgent"
             ' shows as "OB-17 (urgent)".
-            Dim SQLObjednavky As New SqlCommand("SELECT     ID, " &
+            SQLObjednavky = New SqlCommand("SELECT     ID, " &
                                                 "           CASE WHEN LEN(OBJEDNAVKY.Poznamka) > 0 THEN Cislo_Objednavky + ' (' + OBJEDNAVKY.Poznamka +')' ELSE Cislo_Objednavky END as Cislo_Objednavky, " &
                                                 "           Datum, " &
                                                 "           Datum_Odeslani, " &
@@ -271,10 +272,10 @@ Partial Public Class Objednavka_Dodavatel_Pruvodce
                     I.Group = lstObjednavkyOdecet.Groups("OLD")
                 End If
             End While
-            Database.Close(objednavkyReader, SQLObjednavky)
         Catch ex As Exception
-            If objednavkyReader IsNot Nothing AndAlso Not objednavkyReader.IsClosed Then objednavkyReader.Close()
             NETCore.UI.ErrorHandler.HandleErr(ex, MethodBase.GetCurrentMethod)
+        Finally
+            If SQLObjednavky IsNot Nothing Then Database.Close(objednavkyReader, SQLObjednavky)
         End Try
         ' The cursor is reset after the Try, so this also runs when loading fails.
         Application.DoEvents()
