@@ -46,9 +46,12 @@ Public Class Import
         Try
             Me.StartTHR()
         Finally
+            ' Both flags are reset so that a Stop clicked after the last row does not abort the
+            ' first row of the next run.
             Me.Started = False
             Me.Stopped = False
             Me.SetProgress()
+            Application.DoEvents()
             Me.SetTlacitka()
         End Try
     End Sub
@@ -79,13 +82,6 @@ Public Class Import
             Me.SetProgress(Me.CtlDataSource1.DataRowsCount, iItem, "Probíhá import položky " & CStr(iItem) & " z " & CStr(Me.CtlDataSource1.DataRowsCount) & "...")
             iItem += 1
         End While
-        ' Both flags are reset so that a Stop clicked after the last row does not abort the first
-        ' row of the next run.
-        Me.Started = False
-        Me.Stopped = False
-        Me.SetProgress()
-        Application.DoEvents()
-        Me.SetTlacitka()
     End Sub
 
     Private Sub SetProgress()
