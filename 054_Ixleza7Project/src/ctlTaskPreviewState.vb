@@ -101,16 +101,14 @@ Public Class ctlTaskPreviewState
             ' text 
             DrawRect.Offset(0, -1)
             TextFormat = TextFormatFlags.VerticalCenter
+            Dim width_text As Integer
             Using f As New Font(TextRenderer.DefaultFont.Name, 12, FontStyle)
                 TextRenderer.DrawText(e.Graphics, "Hotovo", f, DrawRect, Color.Black, TextFormat)
+                width_text = TextRenderer.MeasureText("Hotovo", f).Width
             End Using
             DrawRect.Offset(0, 1)
 
             ' draw background for progress bar
-            Dim width_text As Integer
-            Using f As New Font(TextRenderer.DefaultFont.Name, 12, FontStyle)
-                width_text = TextRenderer.MeasureText("Hotovo", f).Width
-            End Using
             DrawRect = New Rectangle(HeaderRect.X + width_text, HeaderRect.Y, HeaderRect.Width - width_text, HeaderRect.Height)
 
             ' proccess
