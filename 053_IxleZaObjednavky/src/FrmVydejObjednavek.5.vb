@@ -354,10 +354,12 @@ Partial Public Class FrmVydejObjednavek
       If Grd.Selected.Rows.Count = 1 And Grd.Selected.Rows(0).IsDataRow = False Then
         Set_Tlacitka()
         Exit Sub
-      ElseIf Grd.Selected.Rows.Count = iLastSelectedItemsCount And Grd.Selected.Rows(0).Cells("ID_Polozka").Value = iLastSelectedItemID And SelectedItemsKey() = sLastSelectedItemsKey Then
+      End If
+      Dim sSelectedItemsKey As String = SelectedItemsKey()
+      If Grd.Selected.Rows.Count = iLastSelectedItemsCount And Grd.Selected.Rows(0).Cells("ID_Polozka").Value = iLastSelectedItemID And sSelectedItemsKey = sLastSelectedItemsKey Then
         Exit Sub
       Else
-        sLastSelectedItemsKey = SelectedItemsKey()
+        sLastSelectedItemsKey = sSelectedItemsKey
         iLastSelectedItemsCount = Grd.Selected.Rows.Count
         iLastSelectedItemID = CInt(Grd.Selected.Rows(0).Cells("ID_Polozka").Value)
       End If
