@@ -12,7 +12,6 @@ Public Class AddPriplatekSrazka
 
     Private AddNewMode As Boolean = False
     Private Loaded As Boolean = False
-    Private Ulozeno As Boolean = False
 
     Private iID As Integer = -1
     Private iIDOsoba As Integer = -1
@@ -156,9 +155,9 @@ Public Class AddPriplatekSrazka
             cmd.CommandText &= vbTab & vbTab & "WHERE" & vbTab & "ID=" & iID
             cmd.Parameters.AddWithValue("@Popis", txtPopis.Text)
             cmd.ExecuteNonQuery()
-            Ulozeno = True
         Catch ex As Exception
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Me.DialogResult = Windows.Forms.DialogResult.None
         Finally
             Core.NETCore.Database.Close(cmd)
         End Try
@@ -176,13 +175,9 @@ Public Class AddPriplatekSrazka
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
                     'form is valid - save
-                    Ulozeno = False
                     Ulozit()
-                    If Not Ulozeno Then
-                        'save failed - stay open so the user can retry or cancel
-                        e.Cancel = True
-                        Me.DialogResult = Windows.Forms.DialogResult.None
-                    End If
+                    'save failed - stay open so the user can retry or cancel
+                    If Me.DialogResult = Windows.Forms.DialogResult.None Then e.Cancel = True
                 Else
                     'form is not valid - stop closing
                     e.Cancel = True
