@@ -14,9 +14,6 @@ Public Class AddYearPlanSalesman
     'income variables - unique ID of this year plan, information if new or editing mode
     Private iID As Integer = -1, iNewMode As Boolean = False
 
-    'set when the last save ended with an error
-    Private bSaveFailed As Boolean = False
-
     ''' <summary>
     ''' Constructor for the year plan item class - parameters: unique ID and information, if its new plan or editing mode
     ''' </summary>
@@ -130,9 +127,9 @@ Public Class AddYearPlanSalesman
             ' vykonání databázové operace uložení dat 
             cm.ExecuteNonQuery()
         Catch ex As Exception
-            bSaveFailed = True
             ' pokud došlo k chybě funkce HandleERR ošetří hlášení chyby a uloží informace o chybě
             HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Me.DialogResult = System.Windows.Forms.DialogResult.None
         Finally
             ' uzavření připojení a uvolnění zdroju nezávislě na chybě nebo bezchybovém běhu.  
             Database.Close(cm)
@@ -206,12 +203,8 @@ Public Class AddYearPlanSalesman
         ' Every close other than OK counts as a cancel, including the title-bar close button.
         If Me.DialogResult = System.Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
-                bSaveFailed = False
                 Ulozit()
-                If bSaveFailed Then
-                    e.Cancel = True
-                    Me.DialogResult = System.Windows.Forms.DialogResult.None
-                End If
+                If Me.DialogResult = System.Windows.Forms.DialogResult.None Then e.Cancel = True
             Else
                 ' Resetting DialogResult to None keeps the modal dialog open. Without it, a later
                 ' close would still be treated as a confirmed save.
