@@ -5,7 +5,6 @@ Imports Core
 Imports Ixleza.Controls
 Public Class dr_Nazev
     Private Items As New Selected_Numbers
-    Private Ulozeno As Boolean
 
 
     Public Sub Nacist(ByVal cItems As Selected_Numbers)
@@ -26,9 +25,7 @@ Public Class dr_Nazev
         Set_Tlacitka()
     End Sub
 
-    Private Sub Ulozit()
-
-        Ulozeno = False
+    Private Function Ulozit() As Boolean
 
         Try
 
@@ -67,18 +64,18 @@ Public Class dr_Nazev
             End If
 
             rst1 = Nothing
-            Ulozeno = True
+            Return True
         Catch ex As Exception
             ' Any failure is shown to the user, and BtnOK_Click keeps the form open.
             UI.MsgboxTranslated(ex.Message, MsgBoxStyle.OkOnly, Nothing, "")
+            Return False
         End Try
 
-    End Sub
+    End Function
 
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
-        Ulozit()
-        If Not Ulozeno Then Exit Sub
+        If Not Ulozit() Then Exit Sub
         Me.Close()
     End Sub
 
