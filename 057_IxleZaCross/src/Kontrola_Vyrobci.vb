@@ -32,12 +32,9 @@ Public Class Kontrola_Vyrobci
         Dim rs As New ADODB.Recordset
         ' LIKE is used, so % and _ in a name act as wildcards; single quotes are doubled.
         rs.Open("SELECT * from CROSS_Vyrobci where Nazev like '" & Replace(Nazev & "", "'", "''") & "' ", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
-        If rs.EOF = False Then
-            rs.Close()
-            Return True
-        End If
+        Dim Nalezen As Boolean = Not rs.EOF
         rs.Close()
-        Return False
+        Return Nalezen
     End Function
 
     Private Sub SavePrevodnik()
