@@ -40,15 +40,11 @@ Public Class Add_Vyrobce
     End Sub
 
     Private Sub BtnStorno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStorno.Click
-        If AddNewMode = True Then
-            ' In add mode the blank row exists before the dialog opens, so cancelling removes it.
-            Core.NETCore.Database.DeleteRecord("CROSS_Vyrobci", CInt(Val(Me.Tag)), False, "")
-            BlankRowDeleted = True
-        End If
         Me.Close()
     End Sub
 
     Private Sub Add_Vyrobce_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' In add mode the blank row exists before the dialog opens, so any close but OK removes it.
         If AddNewMode = True AndAlso Not BlankRowDeleted AndAlso Me.DialogResult <> System.Windows.Forms.DialogResult.OK Then
             Core.NETCore.Database.DeleteRecord("CROSS_Vyrobci", CInt(Val(Me.Tag)), False, "")
             BlankRowDeleted = True
