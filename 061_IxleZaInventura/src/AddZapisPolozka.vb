@@ -10,7 +10,6 @@ Public Class AddZapisPolozka
     Private iIDInventura As Integer = -1
     Private iIDPozice As Integer = -1
     Private AddNewMode As Boolean = False
-    Private bChybaUlozeni As Boolean = False
 
     Friend WithEvents Polozka_Produkt1 As New Core.NETCore.Produkty.ActiveXControls.Polozka_Produkt With {.Name = "Polozka_Produkt1", .GetPodprodukt = True, .ProductLabel = "Produkt", .Dock = DockStyle.Top}
     Friend WithEvents Nm_mnozstvi_Zapis As New TextBox With {.Name = "Nm_mnozstvi_Zapis", .Dock = DockStyle.Top}
@@ -62,13 +61,12 @@ Public Class AddZapisPolozka
     End Sub
 
     ''' <summary>Prepise cely radek: produkt, jeho skupinu a kartu ve skladu relace, mnozstvi a zapsanou cenu.</summary>
-    Public Sub Ulozit()
+    Public Function Ulozit() As Boolean
         Dim IDKarta As Integer = NETCore.Warehouse.SkladoveKarty.Karta.GetID(Polozka_Produkt1.IDPodprodukt, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, False)
         Dim Cena As Double = NETCore.Database.cSysnum(txtSkladovaCena.Text)
         Dim c As New SqlClient.SqlCommand("UPDATE INVENTURA_Zapis SET ID_Inventura=@Inventura, ID_Produkt=@Produkt, ID_Podprodukt=@Podprodukt, Mnozstvi=@Mnozstvi, " &
                                           "Mnozstvi_Zapis=@Mnozstvi_Zapis, ID_SkladKarta=@Karta, ID_Pozice=@Pozice, Datum=GetDate(), ID_Uzivatel=@Uzivatel, Poznamka=@Poznamka, " &
                                           "Cena_MJ_Skladova=@Cena WHERE ID=@ID", NETCore.Database.Connection)
-        bChybaUlozeni = False
         Try
             c.Parameters.AddWithValue("@Inventura", iIDInventura)
             c.Parameters.AddWithValue("@Produkt", Polozka_Produkt1.IDSkupina)
@@ -82,13 +80,14 @@ Public Class AddZapisPolozka
             c.Parameters.AddWithValue("@Cena", Cena)
             c.Parameters.AddWithValue("@ID", iID)
             c.ExecuteNonQuery()
+            Return True
         Catch ex As Exception
-            bChybaUlozeni = True
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod())
+            Return False
         Finally
             NETCore.Database.Close(c)
         End Try
-    End Sub
+    End Function
 
     Private Function ValidateForm() As Boolean
         If Polozka_Produkt1.IDPodprodukt < 1 Then
@@ -117,8 +116,7 @@ Public Class AddZapisPolozka
     Private Sub AddZapisPolozka_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Select Case Me.DialogResult
             Case DialogResult.OK, DialogResult.Retry
-                If ValidateForm() Then Ulozit() Else e.Cancel = True
-                If bChybaUlozeni Then e.Cancel = True
+                If Not (ValidateForm() AndAlso Ulozit()) Then e.Cancel = True
             Case Else
                 If AddNewMode Then NETCore.Database.DeleteRecord("INVENTURA_Zapis", iID)
         End Select

@@ -5,7 +5,6 @@ Public Class AddZapisPolozkaSkupina
     Private iIDInventura As Integer = -1
     Private iIDPozice As Integer = -1
     Private AddNewMode As Boolean = False
-    Private bChybaUlozeni As Boolean = False
 
 
     Public Sub New(ByVal ID As Integer, ByVal IDInventura As Integer, ByVal IDPozice As Integer, ByVal AddNewMode As Boolean)
@@ -86,9 +85,8 @@ Public Class AddZapisPolozkaSkupina
     ''' current user, even when another user made the original entry. Errors go to HandleErr and are
     ''' not rethrown.
     ''' </summary>
-    Public Sub Ulozit()
+    Public Function Ulozit() As Boolean
         Dim c As New SqlClient.SqlCommand
-        bChybaUlozeni = False
         c.Connection = NETCore.Database.Connection
 
         Try
@@ -110,16 +108,17 @@ Public Class AddZapisPolozkaSkupina
 
 
             c.ExecuteNonQuery()
+            Return True
 
 
         Catch ex As Exception
-            bChybaUlozeni = True
             NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodInfo.GetCurrentMethod())
+            Return False
         Finally
             NETCore.Database.Close(c)
         End Try
 
-    End Sub
+    End Function
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -180,15 +179,13 @@ Public Class AddZapisPolozkaSkupina
         Select Case Me.DialogResult
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
-                    Ulozit()
-                    If bChybaUlozeni Then e.Cancel = True
+                    If Not Ulozit() Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
             Case Windows.Forms.DialogResult.Retry
                 If ValidateForm() Then
-                    Ulozit()
-                    If bChybaUlozeni Then e.Cancel = True
+                    If Not Ulozit() Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If

@@ -33,7 +33,6 @@ Public Class Inventura
     Private iIDSklad As Integer = -1
     Private iUzavreno As Boolean = False
     Private NaSkupinu As Boolean = False
-    Private UlozeniSelhalo As Boolean = False
 #End Region
 
     Public Sub NacistZamek()
@@ -116,10 +115,9 @@ Public Class Inventura
         End Try
     End Sub
 
-    Private Sub Ulozit()
+    Private Function Ulozit() As Boolean
         Dim Cmd As New SqlCommand
         Cmd.Connection = Database.Connection
-        UlozeniSelhalo = False
         Try
             Cmd.CommandText = "UPDATE		INVENTURA SET				" & _
                               "Nazev='" & Database.CorrectSQLString(Me.TxtNazev.Text, 150) & "', 					" & _
@@ -131,13 +129,14 @@ Public Class Inventura
                               "GroupCondition='" & Database.CorrectSQLString(Me.txtSkupinaZbozi.Text, 100) & "' " & _
                               "WHERE		ID=" & iID
             Cmd.ExecuteNonQuery()
+            Return True
         Catch ex As Exception
-            UlozeniSelhalo = True
             ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
+            Return False
         Finally
             Database.Close(Cmd)
         End Try
-    End Sub
+    End Function
 
     Private Function ValidateForm() As Boolean
         Return True
@@ -150,8 +149,7 @@ Public Class Inventura
         Select Case DialogResult
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
-                    Ulozit()
-                    If UlozeniSelhalo Then e.Cancel = True
+                    If Not Ulozit() Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
