@@ -135,6 +135,26 @@ Public Class InventuraTests
                End Sub
     End Function
 
+    ''' <summary>Finds the group by its number (Kod) and types the counted quantity and, when given, the stock price, then OK.</summary>
+    Private Shared Function ZapisSkupiny(Mnozstvi As String, Optional Cena As String = Nothing) As Action(Of Form)
+        Return Sub(Dlg)
+                   Dim Skupina = Find(Of Core.ctlProductGroup)(Dlg, "CtlProductGroup1")
+                   Skupina.GroupCode = Kod
+                   Skupina.Hledat()
+                   Find(Of Control)(Dlg, "Nm_mnozstvi_Zapis").Text = Mnozstvi
+                   If Cena IsNot Nothing Then Find(Of Control)(Dlg, "txtSkladovaCena").Text = Cena
+                   Klik(Find(Of Control)(Dlg, "BtnOK"))
+               End Sub
+    End Function
+
+    ''' <summary>Chooses the proposal by groups (optPoSkupinach) and accepts it.</summary>
+    Private Shared Function PoSkupinach() As Action(Of Form)
+        Return Sub(Dlg)
+                   CType(Find(Of Control)(Dlg, "optPoSkupinach"), RadioButton).Checked = True
+                   Klik(Find(Of Control)(Dlg, "btnAccept"))
+               End Sub
+    End Function
+
     ''' <summary>Types the user's password into the confirmation and presses OK.</summary>
     Private Shared Function Heslo(Text As String) As Action(Of Form)
         Return Sub(Dlg)
@@ -262,21 +282,11 @@ Public Class InventuraTests
         Dim IDKarta2 = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, 30, 5) SELECT SCOPE_IDENTITY()", IDProdukt2))
         Try
             Using F = Open()
-                Dim Inv = Nova(F, Sub(Dlg)
-                                      CType(Find(Of Control)(Dlg, "optPoSkupinach"), RadioButton).Checked = True
-                                      Klik(Find(Of Control)(Dlg, "btnAccept"))
-                                  End Sub)
+                Dim Inv = Nova(F, PoSkupinach())
                 Dim ID = CInt(Value("SELECT max(ID) FROM INVENTURA"))
                 Assert.Equal("40|10|-1", CStr(Value("SELECT CAST(Mnozstvi AS varchar) + '|' + CAST(Cena_MJ_Skladova AS varchar) + '|' + CAST(ID_SkladKarta AS varchar) FROM INVENTURA_Sklad WHERE ID_Inventura=@ID AND ID_Produkt=" & IDSkupina, ID)))
                 ' 38 counted by the group's number; 2 missing.
-                Dialogs(Sub() Tool(Find(Of Synaptic_Inventura_Zapis)(Inv, "Synaptic_Inventura_Zapis1"), "Nový"),
-                        Sub(Dlg)
-                            Dim Skupina = Find(Of Core.ctlProductGroup)(Dlg, "CtlProductGroup1")
-                            Skupina.GroupCode = Kod
-                            Skupina.Hledat()
-                            Find(Of Control)(Dlg, "Nm_mnozstvi_Zapis").Text = "38"
-                            Klik(Find(Of Control)(Dlg, "BtnOK"))
-                        End Sub)
+                Dialogs(Sub() Tool(Find(Of Synaptic_Inventura_Zapis)(Inv, "Synaptic_Inventura_Zapis1"), "Nový"), ZapisSkupiny("38"))
                 Dim Rozdily = Find(Of Synaptic_Inventura_Rozdily)(Inv, "Synaptic_Inventura_Rozdily1")
                 Tool(Rozdily, "Aktualizovat")
                 Assert.Equal(-2.0, CDbl(Find(Of UltraGrid)(Rozdily, "Grd").Rows.Cast(Of UltraGridRow).Single().Cells("Rozdil").Value))
@@ -309,10 +319,7 @@ Public Class InventuraTests
         Dim IDKarta2 = CInt(Value("INSERT INTO SKLAD_Karty (ID_Sklad, ID_Produkt, MJ_FIFO, FIFO_Cena) VALUES (1, @ID, -10, 5) SELECT SCOPE_IDENTITY()", IDProdukt2))
         Try
             Using F = Open()
-                Nova(F, Sub(Dlg)
-                            CType(Find(Of Control)(Dlg, "optPoSkupinach"), RadioButton).Checked = True
-                            Klik(Find(Of Control)(Dlg, "btnAccept"))
-                        End Sub)
+                Nova(F, PoSkupinach())
                 Dim ID = CInt(Value("SELECT max(ID) FROM INVENTURA"))
                 Assert.Equal("0|0", CStr(Value("SELECT CAST(Mnozstvi AS varchar) + '|' + CAST(Cena_MJ_Skladova AS varchar) FROM INVENTURA_Sklad WHERE ID_Inventura=@ID AND ID_Produkt=" & IDSkupina, ID)))
             End Using
@@ -323,22 +330,11 @@ Public Class InventuraTests
     <Fact>
     Public Sub INVENTURA_EditedGroupEntryKeepsItsStockPrice()
         Using F = Open()
-            Dim Inv = Nova(F, Sub(Dlg)
-                                  CType(Find(Of Control)(Dlg, "optPoSkupinach"), RadioButton).Checked = True
-                                  Klik(Find(Of Control)(Dlg, "btnAccept"))
-                              End Sub)
+            Dim Inv = Nova(F, PoSkupinach())
             Dim ID = CInt(Value("SELECT max(ID) FROM INVENTURA"))
             ' 8 counted by the group's number, at 12 a piece.
             Dim Zapisy = Find(Of Synaptic_Inventura_Zapis)(Inv, "Synaptic_Inventura_Zapis1")
-            Dialogs(Sub() Tool(Zapisy, "Nový"),
-                    Sub(Dlg)
-                        Dim Skupina = Find(Of Core.ctlProductGroup)(Dlg, "CtlProductGroup1")
-                        Skupina.GroupCode = Kod
-                        Skupina.Hledat()
-                        Find(Of Control)(Dlg, "Nm_mnozstvi_Zapis").Text = "8"
-                        Find(Of Control)(Dlg, "txtSkladovaCena").Text = "12"
-                        Klik(Find(Of Control)(Dlg, "BtnOK"))
-                    End Sub)
+            Dialogs(Sub() Tool(Zapisy, "Nový"), ZapisSkupiny("8", "12"))
             Assert.Equal(12.0, CDbl(Value("SELECT Cena_MJ_Skladova FROM INVENTURA_Zapis WHERE ID_Inventura=@ID", ID)))
             ' Opened again and confirmed as it is: the price stays.
             Find(Of UltraGrid)(Zapisy, "Grd").Rows(0).Selected = True
