@@ -216,24 +216,16 @@ Public Class VydejkyTests
 
 #Region "Automatic invoicing"
     ''' <summary>
-    ''' SPRAVCE_FAKTURACE lists a not yet invoiced delivery note, made as VYDEJKY makes it (dispatched today,
-    ''' the date left untouched), under its customer; Start
-    ''' (answered Yes) makes one invoice of the customer's notes and moves their items onto it.
+    ''' SPRAVCE_FAKTURACE (FrmFakturace_Automaticka) refreshed; Vybrat selects a row of its grid, and Start
+    ''' invoices it, each question answered Yes. Returns the type names of the questions.
     ''' </summary>
-    <Fact>
-    Public Sub SpravceFakturace_InvoicesTheDispatchedNotesOfACustomer()
-        Dim Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (N'T052B odběratel') SELECT SCOPE_IDENTITY()"))
-        Dim ID = Vydejka(Karta("T052B-F1", 6), Karta("T052B-F2", 6), Odberatel)
-        Doprava = CInt(Value("INSERT INTO DOPRAVA_CIS_SkupinyDoprav (NazevDopravy) VALUES (N'T052B doprava') SELECT SCOPE_IDENTITY()"))
-        Value("UPDATE DOKLADY_Prijemky SET ID_Doprava=" & Doprava & ", ID_FormaUhrady=1 WHERE ID=@ID", ID)
+    Private Shared Function FakturovatAutomaticky(Vybrat As Action(Of Core.IxleZaGrid)) As List(Of String)
         Dim Zpravy As New List(Of String)
         Using Frm As New IxleZa.Vydej.FrmFakturace_Automaticka
             Frm.Show()
             Find(Of Ixleza.Controls.IStandardButton)(Frm, "BtnRefresh").PerformClick()
             Application.DoEvents()
-            Dim Grd = Find(Of Core.IxleZaGrid)(Frm, "Grd")
-            Dim Radek = Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID_Doprava").Value) = Doprava)
-            Radek.Selected = True
+            Vybrat(Find(Of Core.IxleZaGrid)(Frm, "Grd"))
             Using Tick As New Timer With {.Interval = 100}
                 AddHandler Tick.Tick, Sub()
                                           Dim Dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(d) d.Visible AndAlso d.Modal)
@@ -247,6 +239,21 @@ Public Class VydejkyTests
             End Using
             Application.DoEvents()
         End Using
+        Return Zpravy
+    End Function
+
+    ''' <summary>
+    ''' SPRAVCE_FAKTURACE lists a not yet invoiced delivery note, made as VYDEJKY makes it (dispatched today,
+    ''' the date left untouched), under its customer; Start
+    ''' (answered Yes) makes one invoice of the customer's notes and moves their items onto it.
+    ''' </summary>
+    <Fact>
+    Public Sub SpravceFakturace_InvoicesTheDispatchedNotesOfACustomer()
+        Dim Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (N'T052B odběratel') SELECT SCOPE_IDENTITY()"))
+        Dim ID = Vydejka(Karta("T052B-F1", 6), Karta("T052B-F2", 6), Odberatel)
+        Doprava = CInt(Value("INSERT INTO DOPRAVA_CIS_SkupinyDoprav (NazevDopravy) VALUES (N'T052B doprava') SELECT SCOPE_IDENTITY()"))
+        Value("UPDATE DOKLADY_Prijemky SET ID_Doprava=" & Doprava & ", ID_FormaUhrady=1 WHERE ID=@ID", ID)
+        Dim Zpravy = FakturovatAutomaticky(Sub(Grd) Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID_Doprava").Value) = Doprava).Selected = True)
         Assert.Single(Zpravy)
         Dim Faktura = Core.NETCore.Warehouse.Vydejka.IDDoklad(ID)
         Assert.True(Faktura > 0)
@@ -264,24 +271,11 @@ Public Class VydejkyTests
     Public Sub SpravceFakturace_InvoicesANoteWithoutTransport()
         Dim Odberatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy) VALUES (N'T052D odběratel') SELECT SCOPE_IDENTITY()"))
         Dim ID = Vydejka(Karta("T052D-F1", 6), Karta("T052D-F2", 6), Odberatel)
-        Using Frm As New IxleZa.Vydej.FrmFakturace_Automaticka
-            Frm.Show()
-            Find(Of Ixleza.Controls.IStandardButton)(Frm, "BtnRefresh").PerformClick()
-            Application.DoEvents()
-            Dim Grd = Find(Of Core.IxleZaGrid)(Frm, "Grd")
-            Dim Radek = Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID_Dodavatel").Value) = Odberatel)
-            Assert.Equal(-1, CInt(Radek.Cells("ID_Doprava").Value))
-            Radek.Selected = True
-            Using Tick As New Timer With {.Interval = 100}
-                AddHandler Tick.Tick, Sub()
-                                          Dim Dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(d) d.Visible AndAlso d.Modal)
-                                          If Dlg IsNot Nothing Then Dlg.DialogResult = DialogResult.Yes
-                                      End Sub
-                Tick.Start()
-                Find(Of Ixleza.Controls.IStandardButton)(Frm, "BtnStart").PerformClick()
-                Tick.Stop()
-            End Using
-        End Using
+        FakturovatAutomaticky(Sub(Grd)
+                                  Dim Radek = Grd.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID_Dodavatel").Value) = Odberatel)
+                                  Assert.Equal(-1, CInt(Radek.Cells("ID_Doprava").Value))
+                                  Radek.Selected = True
+                              End Sub)
         Assert.True(Core.NETCore.Warehouse.Vydejka.IDDoklad(ID) > 0)
     End Sub
 #End Region
