@@ -158,7 +158,7 @@ Partial Public Class Karta_Sidlo
             Me.Synaptic_Kontakty_Osoby1.Nacist(ID)
 
         Catch ex As Exception
-            Core.NETCore.Database.Close(cn_SQL_Rs, cn_SQL_cmd)
+            If cn_SQL_cmd IsNot Nothing Then Core.NETCore.Database.Close(cn_SQL_Rs, cn_SQL_cmd)
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
