@@ -101,7 +101,7 @@ Partial Class Synaptic_Inventury
         Appearance5.Image = Global.IxleZa.Inventura.My.Resources.Resources.Tool
         ButtonTool10.SharedPropsInternal.AppearancesSmall.Appearance = Appearance5
         ButtonTool10.SharedPropsInternal.Caption = "Realizace objednávek"
-        ButtonTool10.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlR
+        ButtonTool10.SharedPropsInternal.Shortcut = System.Windows.Forms.Shortcut.CtrlShiftR
         ButtonTool10.SharedPropsInternal.Tag = "<LS:229#>"
         PopupMenuTool2.SharedPropsInternal.Caption = "Možnosti"
         PopupMenuTool2.SharedPropsInternal.DisplayStyle = Infragistics.Win.UltraWinToolbars.ToolDisplayStyle.TextOnlyAlways
