@@ -334,7 +334,7 @@ Public Class Synaptic_Inventura_StavSkladuAktualizovany
                         objKmd.Connection = Core.NETCore.Database.Connection
                         ' Each selected row is deleted by its own statement. The command is
                         ' reused, so Parameters.Clear is needed or a second @ID would be added.
-                        ' Rows deleted before a failure stay deleted.
+                        ' Rows deleted before a failure stay deleted; the error is reported and the list reloaded.
                         Try
                             For i = 0 To Grd.Selected.Rows.Count - 1
                                 objKmd.CommandText = "DELETE    " & _
@@ -345,6 +345,8 @@ Public Class Synaptic_Inventura_StavSkladuAktualizovany
                                 objKmd.ExecuteNonQuery()
 
                             Next i
+                        Catch exDel As Exception
+                            Core.NETCore.UI.ErrorHandler.HandleErr(exDel, System.Reflection.MethodInfo.GetCurrentMethod())
                         Finally
                             Core.NETCore.Database.Close(objKmd)
                             Me.Cursor = System.Windows.Forms.Cursors.Default
