@@ -276,6 +276,15 @@ Public Class InventuraTests
         End Using
     End Sub
     <Fact>
+    Public Sub INVENTURA_CtrlRReloadsTheList()
+        Using F = Open()
+            Dim ID = CInt(Value("INSERT INTO INVENTURA (ID, ID_Sklad, Datum, Nazev) SELECT isnull(max(ID),0) + 1, 1, GETDATE(), N'Ctrl+R' FROM INVENTURA; SELECT max(ID) FROM INVENTURA"))
+            GetType(Form).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(F, {New KeyEventArgs(Keys.Control Or Keys.R)})
+            Nacteno(F)
+            Assert.Contains(ID, Find(Of UltraGrid)(F, "Grd").Rows.Cast(Of UltraGridRow).Select(Function(r) CInt(r.Cells("ID").Value)))
+        End Using
+    End Sub
+    <Fact>
     Public Sub INVENTURA_ByGroupsTakesTheGroupsStockAtItsAveragePrice()
         ' A second product of the group: 30 more at 5, so the group holds 40 at (250 + 150) / 40 = 10.
         Dim IDProdukt2 = CInt(Value("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi, ID_Dodavatel) VALUES (2, @ID, N'" & Kod & "-E', -1) SELECT SCOPE_IDENTITY()", IDSkupina))
