@@ -1350,8 +1350,7 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
         Private Function Items() As List(Of UltraGridRow)
             Dim g = If(_grid.SelectionInChild, _grid.ChildGrid, _grid)
-            Dim l = g.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) r.Index).Select(Function(r) g.RowOf(r)).ToList
-            Return l
+            Return g.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) r.Index).Select(Function(r) g.RowOf(r)).ToList
         End Function
         Default Public ReadOnly Property Item(index As Integer) As UltraGridRow
             Get

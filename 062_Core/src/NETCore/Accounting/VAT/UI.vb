@@ -79,8 +79,7 @@ Public Class UI
     End Sub
 
     Private Shared Function Nacist(ByVal SQL As String) As DataTable
-        Dim t As DataTable = Database.Tabulka(SQL)
-        Return t
+        Return Database.Tabulka(SQL)
     End Function
 
     ''' <summary>Cleneni DPH polozky ID vydaneho dokladu: zapisy deniku DPH jejiho dokladu k potvrzeni.</summary>
