@@ -1,4 +1,4 @@
--- Core screens of issue 10 (first half): user roles (Core.frmUzivateleRole; table in 53_partneri), the exchange rate
+-- Core administration screens: user roles (Core.frmUzivateleRole; table in 53_partneri), the exchange rate
 -- list (Core.FrmKurzovniListek; 038 ExchangeRates reads the rate of a day from it) and the change
 -- log (Core.NETCore.ChangeLog.UI.ShowChangeLog).
 CREATE TABLE GLOBAL_KurzyMen (

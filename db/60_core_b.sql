@@ -1,4 +1,4 @@
--- Core screens of issue 10 (second half): chart of accounts, payments, product names and the
+-- Core screens: chart of accounts, payments, product names and the
 -- warehouse structure, BI month plans, import sessions, locked periods and the company texts.
 
 -- Chart of accounts (UCTO_OSNOVA, FrmUctoPredkontaceEditor; 028 reads Cislo, Nazev, Inventarizovat).

@@ -86,7 +86,7 @@ Public Class ControlsTests
         End Using
     End Sub
 
-    ' Issue 113: IForm.vb
+    ' IForm.vb
 
     ''' <summary>
     ''' A window (an MDI child) closes while its floating child asks about unsaved changes and the
@@ -120,7 +120,7 @@ Public Class ControlsTests
         UI.MDIForm = Before
     End Sub
 
-    ' Issue 113: NForm.vb
+    ' NForm.vb
     ''' <summary>
     ''' Ctrl+S confirms a dialog only while its accept button can be pressed: a document in a
     ''' locked period or without the right disables or hides it.

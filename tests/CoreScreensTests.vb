@@ -3,7 +3,7 @@ Imports Core.Login.Enums
 Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>
-''' Core's screens of issue 10 (second half), each opened as MainForm's RunModuleInternal or its
+''' Core's screens, each opened as MainForm's RunModuleInternal or its
 ''' tool handler opens it, driven through its own buttons, search and edit dialog on the SQL
 ''' Server stand-in: chart of accounts, payments, product names, warehouse structure, BI report,
 ''' import overview, period locking, the company texts and the attendance overview.

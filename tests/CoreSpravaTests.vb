@@ -4,7 +4,7 @@ Imports Core.Login.Enums
 Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>
-''' Core's administration screens (issue 10, first half) through their own code on the SQL Server
+''' Core's administration screens through their own code on the SQL Server
 ''' stand-in, opened as MainForm's RunModuleInternal and tool handler open them: users, groups,
 ''' roles, scheduled tasks, print library, settings, exchange rates, change log, about, process
 ''' manager and the password changer, whose password 013's login then takes.

@@ -186,7 +186,7 @@ Public Class ManagerTests
     ''' frmFinishBasket with Faktura: a numbered issued invoice for the customer holds that item and
     ''' the basket row is closed (state 2), with no error box; the next row closed with Paragon makes
     ''' a receipt the same way. Each document's item carries the 21 % VAT of the product's group, its
-    ''' amount includes it and it has the customer's payment method (issue 59).
+    ''' amount includes it and it has the customer's payment method.
     ''' </summary>
     <Fact>
     Public Sub ContactCentreSellsTheBasketOnAnInvoiceAndAReceipt()
