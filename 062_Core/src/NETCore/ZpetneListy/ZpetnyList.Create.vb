@@ -31,14 +31,14 @@ Partial Public Class ZpetnyList
 
     ''' <summary>Odberatel a prijemce zpetneho listu (VRACENKY.ID_Kontakt, ID_Prijemce); -1 bez nich (052 frmPrehledProdeje).</summary>
     Public Shared Function IDPartner(ByVal ID As Integer) As Integer
-        Return Sloupec_h052g("ID_Kontakt", ID)
+        Return SloupecVracenky("ID_Kontakt", ID)
     End Function
 
     Public Shared Function IDPrijemce(ByVal ID As Integer) As Integer
-        Return Sloupec_h052g("ID_Prijemce", ID)
+        Return SloupecVracenky("ID_Prijemce", ID)
     End Function
 
-    Private Shared Function Sloupec_h052g(ByVal Sloupec As String, ByVal ID As Integer) As Integer
+    Private Shared Function SloupecVracenky(ByVal Sloupec As String, ByVal ID As Integer) As Integer
         Return CInt(Val(Database.Scalar("SELECT isnull(" & Sloupec & ",-1) FROM VRACENKY WHERE ID=@ID", "@ID", ID) & ""))
     End Function
 End Class

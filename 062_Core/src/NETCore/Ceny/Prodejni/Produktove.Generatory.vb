@@ -11,11 +11,11 @@ Partial Public Class Produktove
     ''' </summary>
     Private Shared Function ProduktyRozsahu(ByVal IDDodavatel As Integer, ByVal Level As UrovenSkladu, ByVal IDSkupina As Integer, ByVal Prepsat As Boolean) As List(Of Integer)
         Dim Podminka As String
-        Select Case CInt(Level)
-            Case 1 : Podminka = "s.ID_Skupina=@G"
-            Case 2 : Podminka = "s.ID_Podskupina=@G"
-            Case 3 : Podminka = "s.ID_Sortiment=@G"
-            Case 4 : Podminka = "s.ID=@G"
+        Select Case Level
+            Case UrovenSkladu.Skupina : Podminka = "s.ID_Skupina=@G"
+            Case UrovenSkladu.Podskupina : Podminka = "s.ID_Podskupina=@G"
+            Case UrovenSkladu.Sortiment : Podminka = "s.ID_Sortiment=@G"
+            Case UrovenSkladu.Produkt : Podminka = "s.ID=@G"
             Case Else : Podminka = "1=1"
         End Select
         Dim cm As New SqlCommand("SELECT p.ID FROM SKLAD_Produkty p JOIN SKLAD_Produkty s ON s.ID=p.ID_Parent WHERE p.ID_Level=2 AND " & Podminka &
