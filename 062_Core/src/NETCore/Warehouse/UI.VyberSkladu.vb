@@ -17,8 +17,7 @@ Partial Public Class UI
             Frm.AcceptButton = Btn
             For Each ID As Integer In ListOfWarehouse(JenHlavni)
                 If ID = IDSkladVynechat Then Continue For
-                Dim Nazev As Object = Nothing
-                Nazev = Database.Scalar("SELECT isnull(Number,'') + ' ' + isnull(Name,'') FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", "@ID", ID)
+                Dim Nazev As Object = Database.Scalar("SELECT isnull(Number,'') + ' ' + isnull(Name,'') FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", "@ID", ID)
                 Dim i As Integer = Lst.Items.Add(New KeyValuePair(Of Integer, String)(ID, Nazev & ""))
                 If ID = IDVybrany Then Lst.SelectedIndex = i
             Next
