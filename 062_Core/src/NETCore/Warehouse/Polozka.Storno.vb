@@ -5,30 +5,26 @@ Partial Public Class Polozka
     ''' <summary>Storno vydeje (052 frmPrehledProdeje): doklad storna polozky (DOKLADY_Polozky.ID_Storno); -1 bez storna.</summary>
     Public Shared Property IDStorno(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota_h052g("ID_Storno", ID) & ""))
+            Return CInt(Val(HodnotaSloupce("ID_Storno", ID) & ""))
         End Get
         Set(ByVal value As Integer)
-            Zapsat_h052g("ID_Storno", ID, value)
+            ZapsatSloupec(ID, "ID_Storno", value)
         End Set
     End Property
 
     ''' <summary>Polozka, s niz je polozka svazana stornem vydeje (DOKLADY_Polozky.ID_StornoItem).</summary>
     Public Shared Property IDStornoItem(ByVal ID As Integer) As Integer
         Get
-            Return CInt(Val(Hodnota_h052g("ID_StornoItem", ID) & ""))
+            Return CInt(Val(HodnotaSloupce("ID_StornoItem", ID) & ""))
         End Get
         Set(ByVal value As Integer)
-            Zapsat_h052g("ID_StornoItem", ID, value)
+            ZapsatSloupec(ID, "ID_StornoItem", value)
         End Set
     End Property
 
-    Private Shared Function Hodnota_h052g(ByVal Sloupec As String, ByVal ID As Integer) As Object
+    Private Shared Function HodnotaSloupce(ByVal Sloupec As String, ByVal ID As Integer) As Object
         Return Database.Scalar("SELECT isnull(" & Sloupec & ",-1) FROM DOKLADY_Polozky WHERE ID=@ID", "@ID", ID)
     End Function
-
-    Private Shared Sub Zapsat_h052g(ByVal Sloupec As String, ByVal ID As Integer, ByVal Hodnota As Integer)
-        Database.Execute("UPDATE DOKLADY_Polozky SET " & Sloupec & "=@H WHERE ID=@ID", "@H", Hodnota, "@ID", ID)
-    End Sub
 
 End Class
 End Namespace
