@@ -12,7 +12,7 @@ Public Class IMDIStyle
         Pink = 6
         Navy = 7
         Aquamarine = 8
-        ' Jmena stylu podle barevneho schematu strediska (020 MainFormV9.5), na barvy vyse.
+        ' Jmena stylu podle barevneho schematu strediska (020 MainFormV9.StrediskaSklady), na barvy vyse.
         Office2010Black = Aquamarine
         Office2010Blue = Blue
         Office2007Black = Navy
