@@ -111,7 +111,7 @@ Partial Public Class AutoFinisher
             End Get
         End Property
 
-        ' Realizace objednavek (053 FrmVydejObjednavek.4, FrmVydejObjednavekInfo).
+        ' Realizace objednavek (053 FrmVydejObjednavek.Toolbar, FrmVydejObjednavekInfo).
         Public Property QtyOrdered As Double
         ''' <summary>Skladem primo tento produkt (bez zamenitelnych produktu skupiny).</summary>
         Public Property QtyAvailableDirect As Double
