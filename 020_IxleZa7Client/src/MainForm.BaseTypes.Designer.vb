@@ -1,5 +1,0 @@
-Partial Class MainForm
-    Inherits Ixleza.Controls.IMDIForm
-    Implements Core.NETCore.UserInterface.IMainForm
-
-End Class
