@@ -1,5 +1,5 @@
--- Price engine of 043 IxleZaCeny (CtlStructure.5's toolbar): policy backups, price locks of product
--- groups, and the reference-price settings of the price manager's tree.
+-- Price engine of 043 IxleZaCeny (the toolbar in ctlStructure.Toolbars.vb): policy backups, price
+-- locks of product groups, and the reference-price settings of the price manager's tree.
 
 -- A backup of the whole price policy (Core.NETCore.Ceny.Tools): margins and discounts of all suppliers.
 CREATE TABLE SYSTEM_Kontakty_Backup (

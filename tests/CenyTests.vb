@@ -298,7 +298,7 @@ Public Class CenyTests
         End Try
     End Sub
 
-    ' The price manager's toolbar (CtlStructure.5), as its tool click raises it.
+    ' The price manager's toolbar (ctlStructure.Toolbars.vb), as its tool click raises it.
     Private Shared Sub Tool(Struktura As IxleZa.Ceny.ctlStructure, Key As String)
         Dim Bar = CType(GetType(IxleZa.Ceny.ctlStructure).GetProperty("tbMainTools", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Struktura), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
         GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools(Key)})
