@@ -339,7 +339,7 @@ Public Class PrijemPrijateDokladyTests
         Assert.Equal(12.5, CDbl(Value("SELECT Hmotnost_Brutto FROM DOKLADY WHERE ID=@ID", ID)))
     End Sub
 
-    ' Issue 113: Doklad.7.vb (right 242 on level 5), FS_Prejimka_CarKod.vb (OK before a scan).
+    ' Doklad.Udalosti.vb (right 242 on level 5), FS_Prejimka_CarKod.vb (OK before a scan).
 
     ''' <summary>
     ''' A user without right 242 who signs the received invoice's level 5 (Příjem na sklad) is told so,
