@@ -227,7 +227,7 @@ Public Class PrijemPolozkyDalsiTests
                                               End Sub)
     End Sub
 
-    ' Issue 113: Polozka_Cenina.2/.3, Nastaveni_Tiskopisu.
+    ' Polozka_Cenina.Ulozeni/.Prepocty, Nastaveni_Tiskopisu.
 
     <Fact>
     Public Sub VoucherPricedInTheHomeCurrencyIsConvertedAtTheInvoiceRate()

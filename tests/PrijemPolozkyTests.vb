@@ -273,7 +273,7 @@ Public Class PrijemPolozkyTests
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY_Polozky WHERE ID_Doklad=@ID", ID)))
     End Sub
 
-    ' Issue 115: Polozka_Zbozi.3.
+    ' Polozka_Zbozi.Ulozeni.
 
     <Fact>
     Public Sub ReturnedGoodsItemSavedWithANegativePurchasePrice()

@@ -1,5 +1,5 @@
 Namespace Global.IxleZa.TranslatorEngine
-    ''' <summary>Texty casti (IxleZa.Prijem.Translator) pod jmenem, jimz je cte editor polozky majetku (POLOZKA_Majetek.4).</summary>
+    ''' <summary>Texty casti (IxleZa.Prijem.Translator) pod jmenem, jimz je cte editor polozky majetku (Polozka_Majetek.Prepocty).</summary>
     Public Class Translator
         Inherits Global.IxleZa.Prijem.Translator
     End Class
