@@ -171,7 +171,7 @@ Public Class PrijemDokladyTests
         End Try
     End Sub
 
-    ' Issue 115: Prijem_Chyby.
+    ' Prijem_Chyby.
 
     <Fact>
     Public Sub PRIJATE_DOKL_CHYBY_ShowsByHowManyPercentTheInvoicedPriceIsBelowTheList()

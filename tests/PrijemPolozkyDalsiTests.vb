@@ -265,7 +265,7 @@ Public Class PrijemPolozkyDalsiTests
         End Using
     End Sub
 
-    ' Issue 115: Polozka_Zaloha.
+    ' Polozka_Zaloha.
 
     <Fact>
     Public Sub DepositPricedInTheHomeCurrencyIsConvertedAtTheInvoiceRate()
