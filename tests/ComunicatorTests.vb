@@ -135,7 +135,7 @@ Public Class ComunicatorTests
         Using F = Open()
             Dim Row = Grid(F).Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CStr(r.Cells("Zprava").Value) = "První")
             ' As a click on the row: it alone is selected.
-            DirectCast(Grid(F), DataGridView).ClearSelection()
+            Grid(F).ClearSelection()
             Row.Selected = True
             Application.DoEvents()
             Click(F, "Označit jako přečtené")

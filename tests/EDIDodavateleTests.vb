@@ -80,7 +80,7 @@ Public Class EDIDodavateleTests
     Private Function FetchAndImport(F As Ixleza.Controls.IForm, Configure As Action(Of Integer), Optional Rows As Integer = 1) As String
         ' A message box the screen shows (a failed fetch) is closed and its text fails the test.
         Dim Messages As New List(Of String)
-        Using Tick = CloseBoxes(Messages, CType(F, Form))
+        Using Tick = CloseBoxes(Messages, F)
             F.Show()
             Application.DoEvents()
             ' The centre whose login to the service is used.

@@ -220,7 +220,7 @@ Public Class FileMgmTests
             Assert.Equal(1, CInt(Value("SELECT ID_Uzivatel FROM FILES_Slozky WHERE ID=@ID AND ID_Parent=-2", ID)))
             ' Reloaded: the user's root lists the folders the user owns.
             Tool(F, "FoldersView1", "Aktualizovat")
-            Assert.Equal("-2", CType(Tree(F).GetNodeByKey(CStr(ID)).Parent, UltraTreeNode).Key)
+            Assert.Equal("-2", Tree(F).GetNodeByKey(CStr(ID)).Parent.Key)
         End Using
     End Sub
 
@@ -234,7 +234,7 @@ Public Class FileMgmTests
             Dim Messages As New List(Of String)
             Using CloseBoxes(Messages)
                 ' Opening the parent lists its subfolder with the description beside it.
-                SelectFolder(F, CInt(CType(Tree(F).GetNodeByKey(CStr(Child)).Parent, UltraTreeNode).Key))
+                SelectFolder(F, CInt(Tree(F).GetNodeByKey(CStr(Child)).Parent.Key))
             End Using
             Assert.Empty(Messages)
             Dim Item = List(F).Items.Cast(Of UltraListViewItem).Single()

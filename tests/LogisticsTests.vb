@@ -149,7 +149,7 @@ Public Class LogisticsTests
 
                 ' The route's lines and its last 35 days, once the loads the list started are done.
                 WaitIdle(F)
-                DirectCast(Grid, DataGridView).ClearSelection()
+                Grid.ClearSelection()
                 Application.DoEvents()
                 WaitIdle(F)
                 Row.Selected = True

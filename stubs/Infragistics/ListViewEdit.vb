@@ -15,7 +15,7 @@ Namespace Infragistics.Win.UltraWinListView
         Public Event ItemExitingEditMode As EventHandler(Of ItemExitingEditModeEventArgs)
         Protected Overrides Sub OnAfterLabelEdit(e As LabelEditEventArgs)
             MyBase.OnAfterLabelEdit(e)
-            Dim Item = TryCast(Items(e.Item), UltraListViewItem)
+            Dim Item = Items(e.Item)
             If Item Is Nothing Then Return
             If Not e.CancelEdit AndAlso e.Label IsNot Nothing Then Item.Text = e.Label
             RaiseEvent ItemExitingEditMode(Me, New ItemExitingEditModeEventArgs(Item, e.CancelEdit OrElse e.Label Is Nothing))

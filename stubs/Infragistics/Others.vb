@@ -1283,7 +1283,7 @@ Namespace Infragistics.Win.UltraWinDataSource
             End Get
         End Property
         Private Function GetList() As IList Implements IListSource.GetList
-            Return CType(Table.DefaultView, IList)
+            Return Table.DefaultView
         End Function
     End Class
 End Namespace

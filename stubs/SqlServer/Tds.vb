@@ -323,7 +323,7 @@ Public Class TdsColumn
         ElseIf t Is GetType(TimeSpan) Then
             c.Kind = "time"
         Else
-            c.Kind = If(values.All(Function(v) v Is DBNull.Value OrElse CStr(ToText(v)).Length <= 4000), "str", "plp")
+            c.Kind = If(values.All(Function(v) v Is DBNull.Value OrElse ToText(v).Length <= 4000), "str", "plp")
         End If
         Return c
     End Function
