@@ -35,7 +35,7 @@ Partial Public Class ctlVzhled
 
     Public Property Appearance As Infragistics.Win.Appearance
         Get
-            Return CType(BtnVzhled.Appearance, Infragistics.Win.Appearance)
+            Return BtnVzhled.Appearance
         End Get
         Set(ByVal value As Infragistics.Win.Appearance)
             BtnVzhled.Appearance = value

@@ -9,7 +9,7 @@ Public Class UI
     ''' _Sysevents_Users); ID je treti cast.
     ''' </summary>
     Public Shared Sub GetOnlineUserList(ByVal Combo As Infragistics.Win.UltraWinEditors.UltraComboEditor)
-        Dim Selected As Object = If(Combo.SelectedItem Is Nothing, Nothing, CType(Combo.SelectedItem, Infragistics.Win.ValueListItem).DataValue)
+        Dim Selected As Object = If(Combo.SelectedItem Is Nothing, Nothing, Combo.SelectedItem.DataValue)
         Combo.Items.Clear()
         Combo.Items.Add("U_0_-1", "Všem")
         Dim cm As New SqlCommand("SELECT v_UZIVATELE_Jmeno.ID, v_UZIVATELE_Jmeno.Uzivatel, " &

@@ -51,9 +51,9 @@ Public Class CompanyWarehouseInfo
     ''' </summary>
     Public Shared Function TurnoverInfo(ByVal Session As Object, ByVal Stocks As List(Of Integer), ByVal Top As Integer, ByVal WithoutMinimum As Boolean, ByVal MonthsBack As Integer) As SortedList(Of Integer, ItemTurnoverInfo)
         Dim l As New SortedList(Of Integer, ItemTurnoverInfo)
-        Dim Sklady As String = String.Join(",", Stocks.Select(Function(s) CInt(s).ToString))
+        Dim Sklady As String = String.Join(",", Stocks.Select(Function(s) s.ToString))
         If Sklady.Length = 0 Then Return l
-        Dim cm As New SqlCommand("SELECT TOP " & CInt(Top) & " pr.ID, pr.Kod_Zbozi, pr.TecDoc_BrandName, pr.Nazev_2, count(DISTINCT d.ID) AS Pocet, sum(isnull(p.Mnozstvi_Vydej, 0)) AS Mnozstvi, " &
+        Dim cm As New SqlCommand("SELECT TOP " & Top & " pr.ID, pr.Kod_Zbozi, pr.TecDoc_BrandName, pr.Nazev_2, count(DISTINCT d.ID) AS Pocet, sum(isnull(p.Mnozstvi_Vydej, 0)) AS Mnozstvi, " &
                                  "sum(isnull(p.Cena_Celkem_PoSleve, 0)) AS Obrat, sum(isnull(p.Cena_Celkem_PoSleve, 0) - isnull(p.Mnozstvi_Vydej, 0) * isnull(p.Cena_Nakup_MJ, 0)) AS Marze, " &
                                  "max(isnull(k.Minimum, 0)) AS Minimum " &
                                  "FROM DOKLADY d JOIN DOKLADY_Polozky p ON p.ID_Doklad=d.ID JOIN SKLAD_Produkty pr ON pr.ID=p.ID_Produkt " &

@@ -39,7 +39,7 @@ Public Class Location
     ''' </summary>
     Public Shared Function DynamicPositionsWithPatternInOneLine(ByVal Typ As OnStockTypes, ByVal ColumnSkupina As String, ByVal IDSklad As Integer) As String
         Return "(SELECT string_agg(" & NazevPozice & ", ',') FROM SKLAD_Karty_Umisteni_Dynamicke Dyn LEFT JOIN SKLAD_CIS_Pozice Poz ON Poz.ID=Dyn.ID_Pozice " &
-               "WHERE Dyn.ID_Sklad=" & CInt(IDSklad) & " AND Dyn.ID_Skupina=" & ColumnSkupina & " AND " &
+               "WHERE Dyn.ID_Sklad=" & IDSklad & " AND Dyn.ID_Skupina=" & ColumnSkupina & " AND " &
                If(Typ = OnStockTypes.DeletedPosition, "isnull(Dyn.IsDeleted,0)=1", "isnull(Dyn.IsDeleted,0)<>1 AND " & If(Typ = OnStockTypes.WithStock, "isnull(Dyn.Qty,0) > 0", "isnull(Dyn.Qty,0) <= 0")) & ")"
     End Function
 
@@ -49,7 +49,7 @@ Public Class Location
     ''' </summary>
     Public Shared Function ExtendedPositionsWithPatternInOneLine(ByVal ColumnSkupina As String, ByVal IDSklad As Integer, ByVal Deleted As Boolean) As String
         Return "(SELECT string_agg(" & NazevPozice & ", ',') FROM SKLAD_Karty_Skupiny_Pozice Ext LEFT JOIN SKLAD_CIS_Pozice Poz ON Poz.ID=Ext.ID_Pozice " &
-               "WHERE Ext.ID_Sklad=" & CInt(IDSklad) & " AND Ext.ID_Skupina=" & ColumnSkupina & " AND isnull(Ext.Deleted,0)" & If(Deleted, "=1", "<>1") & ")"
+               "WHERE Ext.ID_Sklad=" & IDSklad & " AND Ext.ID_Skupina=" & ColumnSkupina & " AND isnull(Ext.Deleted,0)" & If(Deleted, "=1", "<>1") & ")"
     End Function
 
     ''' <summary>Pozice skupiny ve skladu relace (viz vyse).</summary>
