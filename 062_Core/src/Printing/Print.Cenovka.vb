@@ -14,11 +14,4 @@ Partial Public Module Print
         If IDReport > 0 Then NahledTisk(IDReport, "{SKLAD_Produkty.ID}=" & IDProdukt, DocName:="Cenovka")
     End Sub
 End Module
-
-Partial Module UI
-    ''' <summary>Nazev tiskopisu IDReport (PRINT_Report.Nazev); prazdny, kdyz neni.</summary>
-    Public Function GetTiskopisNazev(ByVal IDReport As Integer) As String
-        Return Trim(Global.Core.NETCore.Database.Scalar("SELECT Nazev FROM PRINT_Report WHERE ID=@ID", "@ID", IDReport) & "")
-    End Function
-End Module
 End Namespace
