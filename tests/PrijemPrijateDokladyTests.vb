@@ -241,6 +241,25 @@ Public Class PrijemPrijateDokladyTests
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM DOKLADY WHERE ID_Kontakt=@ID", IDDodavatel)))
     End Sub
 
+    ''' <summary>
+    ''' The new-document wizard (AddDokladWizard) confirmed for a delivery note whose VAT date was
+    ''' left empty: the note is made with the issue date as its VAT date and opens.
+    ''' </summary>
+    <Fact>
+    Public Sub AddDokladWizard_DeliveryNoteWithAnEmptyVatDateIsMade()
+        Dim Texty = Dialogy(Sub()
+                                Using W As New AddDokladWizard(Core.NETCore.Doklady.Vydane.Enums.TypyPrijatychFaktur.DODACI_LIST)
+                                    W.ctlDodavatel.IDKontakt = IDDodavatel
+                                    W.TxtCisloDokladu.Text = "DL-009-W"
+                                    W.DT_DPH.Value = Nothing
+                                    W.ShowDialog()
+                                End Using
+                            End Sub,
+                            Odpoved(DialogResult.OK),
+                            Odpoved(DialogResult.Cancel))
+        Assert.Equal(Now.Date, CDate(Value("SELECT Datum_Prijeti FROM DOKLADY WHERE ID_Kontakt=@ID AND Cislo_Dokladu=N'DL-009-W'", IDDodavatel)).Date)
+    End Sub
+
     <Fact>
     Public Sub PRIJ_DOD_LIST_DeliveryNoteEditedAndDeleted()
         Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.DodaciList, IDDodavatel, IDDodavatel, 1, "DL-009-1", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)

@@ -139,7 +139,7 @@ Partial Public Class AddDokladWizard
         End If
 
         ' The VAT date is required only for invoices, the only type that enables the VAT rate.
-        If Me.OptFaktura.Checked AndAlso IsDBNull(DT_DPH.Value) Then
+        If Me.OptFaktura.Checked AndAlso (DT_DPH.Value Is Nothing OrElse IsDBNull(DT_DPH.Value)) Then
             UI.MsgboxTranslated(Translator.LocalizedString(838), MsgBoxStyle.Information)
             Me.DT_DPH.Focus()
             Return False
@@ -150,13 +150,14 @@ Partial Public Class AddDokladWizard
 
     ''' <summary>
     ''' Errors are only reported here, never rethrown, so the close still goes ahead even if
-    ''' creating or opening the document fails.
+    ''' creating or opening the document fails. An empty due or taxable-supply date takes the
+    ''' issue date.
     ''' </summary>
     Private Sub OpenFaktura()
         Try
             iID = CD.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, CType(Me.CboDruhDokladu.SelectedItem.DataValue, CD.Vydane.Enums.Druhy), Me.ctlDodavatel.IDKontakt, Me.CtlFakturuje.IDKontakt,
                 CInt(CboStredisko.SelectedItem.DataValue), TxtCisloDokladu.Text, CDate(Me.DT_Vystaveni.Value), _
-                CDate(Me.DT_Splatnost.Value), CDate(Me.DT_DUZP.Value), CDate(Me.DT_DPH.Value), _
+                CDate(If(IsDate(Me.DT_Splatnost.Value), Me.DT_Splatnost.Value, Me.DT_Vystaveni.Value)), CDate(If(IsDate(Me.DT_DUZP.Value), Me.DT_DUZP.Value, Me.DT_Vystaveni.Value)), CDate(Me.DT_DPH.Value), _
                 Me.ChkCiziMena.Checked, Me.ChkBezDPH.Checked, Me.chkZavazekMimoIS.Checked, CInt(Me.nm_Rok_Mesic.Value), _
                 CInt(Me.Cbo_Mesic.SelectedItem.DataValue), CInt(Me.CboMena1.SelectedItem.DataValue), CDbl(Me.nm_Kurz.Value), CDbl(Me.nm_KurzDPH.Value))
 
@@ -189,14 +190,15 @@ Partial Public Class AddDokladWizard
     ''' <summary>
     ''' An advance invoice always uses kind Vystavena and never carries ZavazekMimoIS. There is
     ''' no EDI import or recalculation, and it always opens in the default form, whatever item
-    ''' option is chosen.
+    ''' option is chosen. An empty due, taxable-supply or VAT date takes the issue date.
     ''' </summary>
     Private Sub OpenZaloha()
         Try
             ' zaloha je v programu zakladana jako Vystavena - pridana patricna strana formularove na zaloha manualne
             iID = CD.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, CD.Vydane.Enums.Druhy.Vystavena, Me.ctlDodavatel.IDKontakt, Me.CtlFakturuje.IDKontakt, _
                 CInt(CboStredisko.SelectedItem.DataValue), TxtCisloDokladu.Text, CDate(Me.DT_Vystaveni.Value), _
-                CDate(Me.DT_Splatnost.Value), CDate(Me.DT_DUZP.Value), CDate(Me.DT_DPH.Value), Me.ChkCiziMena.Checked, _
+                CDate(If(IsDate(Me.DT_Splatnost.Value), Me.DT_Splatnost.Value, Me.DT_Vystaveni.Value)), CDate(If(IsDate(Me.DT_DUZP.Value), Me.DT_DUZP.Value, Me.DT_Vystaveni.Value)), _
+                CDate(If(IsDate(Me.DT_DPH.Value), Me.DT_DPH.Value, Me.DT_Vystaveni.Value)), Me.ChkCiziMena.Checked, _
                 Me.ChkBezDPH.Checked, False, CInt(Me.nm_Rok_Mesic.Value), CInt(Me.Cbo_Mesic.SelectedItem.DataValue), _
                 CInt(Me.CboMena1.SelectedItem.DataValue), CDbl(Me.nm_Kurz.Value), CDbl(Me.nm_KurzDPH.Value))
 
@@ -209,13 +211,14 @@ Partial Public Class AddDokladWizard
     End Sub
     ''' <summary>
     ''' Same flow as the invoice, but the kind is fixed to DodaciList and ZavazekMimoIS is
-    ''' always passed as False.
+    ''' always passed as False. An empty due, taxable-supply or VAT date takes the issue date.
     ''' </summary>
     Private Sub OpenDodaciList()
         Try
             iID = CD.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, CD.Vydane.Enums.Druhy.DodaciList, Me.ctlDodavatel.IDKontakt, Me.CtlFakturuje.IDKontakt, _
                 CInt(CboStredisko.SelectedItem.DataValue), TxtCisloDokladu.Text, CDate(Me.DT_Vystaveni.Value), _
-                CDate(Me.DT_Splatnost.Value), CDate(Me.DT_DUZP.Value), CDate(Me.DT_DPH.Value), Me.ChkCiziMena.Checked, _
+                CDate(If(IsDate(Me.DT_Splatnost.Value), Me.DT_Splatnost.Value, Me.DT_Vystaveni.Value)), CDate(If(IsDate(Me.DT_DUZP.Value), Me.DT_DUZP.Value, Me.DT_Vystaveni.Value)), _
+                CDate(If(IsDate(Me.DT_DPH.Value), Me.DT_DPH.Value, Me.DT_Vystaveni.Value)), Me.ChkCiziMena.Checked, _
                 Me.ChkBezDPH.Checked, False, CInt(Me.nm_Rok_Mesic.Value), CInt(Me.Cbo_Mesic.SelectedItem.DataValue), _
                 CInt(Me.CboMena1.SelectedItem.DataValue), CDbl(Me.nm_Kurz.Value), CDbl(Me.nm_KurzDPH.Value))
 
