@@ -95,8 +95,8 @@ Partial Public Class Doklad_Zaloha
             ' Item edits raised while the form is still loading would reload VAT for a
             ' document that is not ready yet.
             If Not Loaded Then Exit Sub
-            Dph1.Nacist2(Me.iID, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.PrijemSledovaniNaSklade)
-            Dph2.Nacist(Me.iID, Me.iID_Mena, Me.iID_Mena_Cizi, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.PrijemSledovaniNaSklade)
+            Dph1.Nacist2(Me.iID, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Zaloha)
+            Dph2.Nacist(Me.iID, Me.iID_Mena, Me.iID_Mena_Cizi, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Zaloha)
         Catch
         End Try
     End Sub
