@@ -94,7 +94,7 @@ Public Class EmailTests
     ''' A mail server for one test: it takes every message (SMTP: greeting, EHLO, MAIL, RCPT, DATA)
     ''' and keeps its envelope recipients and its text.
     ''' </summary>
-    Private Class SmtpListener
+    Friend Class SmtpListener
         Implements IDisposable
         Public ReadOnly Messages As New List(Of KeyValuePair(Of List(Of String), String))
         Private ReadOnly Listener As New TcpListener(IPAddress.Loopback, 0)

@@ -385,4 +385,47 @@ Public Class PrijemPrijateDokladyTests
         End Using
         Assert.Equal(0.0, CDbl(Value("SELECT MJ_Dodano FROM DOKLADY_Prejimka WHERE ID_Doklad=@ID", ID)))
     End Sub
+
+    ' Tisk_Prijemka.vb (e-mail of an invoice's receipts), ValidacePrijmu.vb (an item without a card),
+    ' frmPriceInfo.vb (a delivery note's VAT).
+
+    ''' <summary>
+    ''' The receipts print of a received invoice (Tisk_Prijemka, as the editor's btnTiskPrijemky opens
+    ''' it), sent by e-mail only: the attachments are the invoice's two receipts.
+    ''' </summary>
+    <Fact>
+    Public Sub PRIJEMKY_AnInvoicesReceiptsAreEmailed()
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, IDDodavatel, IDDodavatel, 1, "FP-009-MAIL", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        For Each Cislo In {"PR-009-M1", "PR-009-M2"}
+            Dim IDPrijemka = CInt(Value("INSERT INTO DOKLADY_Prijemky (ID_Dodavatel, Cislo, Datum) VALUES (@ID, N'" & Cislo & "', getdate()) SELECT SCOPE_IDENTITY()", IDDodavatel))
+            Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Prijemka, Mnozstvi_Prijem) VALUES (@ID, " & IDPrijemka & ", 1)", ID)
+        Next
+        Dim IDReport As Integer
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("INSERT INTO PRINT_Report (ID_Skupina, Nazev, Report) VALUES (@S, N'Příjemka', @R); SELECT SCOPE_IDENTITY()", cn)
+            cm.Parameters.AddWithValue("@S", Tisk_Prijemka.PrintGroup)
+            cm.Parameters.AddWithValue("@R", Text.Encoding.UTF8.GetBytes("<Report Title=""Příjemka""><Table Name=""DOKLADY_Prijemky"" /></Report>"))
+            IDReport = CInt(cm.ExecuteScalar())
+        End Using
+        Using Server As New EmailTests.SmtpListener
+            Core.Shared.Setting.SettingForIxlezaWeb.SMTPServer = "127.0.0.1"
+            Core.Shared.Setting.SettingForIxlezaWeb.SMTPServerPort = Server.Port
+            Core.Shared.Setting.SettingForIxlezaWeb.SMTPServerMailFrom = "sklad@firma.cz"
+            Try
+                Using F As New Tisk_Prijemka(Tisk_Prijemka.TypID.Faktura, ID)
+                    F.Nacist()
+                    F.Show()
+                    Find(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(F, "ChkNetiskDoklad").Checked = True
+                    Find(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(F, "chkSendByEmail").Checked = True
+                    Find(Of Ixleza.Controls.ITextEditor)(F, "txtEmailAdress").Text = "dodavatel@example.cz"
+                    Klik(Find(Of Control)(F, "BtnTisk"))
+                End Using
+            Finally
+                Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID IN (20000019, 20000020, 20000024); DELETE FROM PRINT_Report WHERE ID=@ID", IDReport)
+            End Try
+            ' The attachment's name, as the message encodes it.
+            Dim Nazvy = Text.RegularExpressions.Regex.Matches(Assert.Single(Server.Messages).Value, "filename=""=\?utf-8\?B\?([^?]+)\?=""").Cast(Of Text.RegularExpressions.Match).Select(Function(m) Text.Encoding.UTF8.GetString(Convert.FromBase64String(m.Groups(1).Value)))
+            Assert.Equal({"Příjemka PR-009-M1 .pdf", "Příjemka PR-009-M2 .pdf"}, Nazvy)
+        End Using
+    End Sub
 End Class

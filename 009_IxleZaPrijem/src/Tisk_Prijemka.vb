@@ -71,12 +71,17 @@ Public Class Tisk_Prijemka
         ' skips the email.
         If chkSendByEmail.Checked And Not Trim(txtEmailAdress.Text & "") = "" Then
             Dim NazevPDF As String = ""
-            NazevPDF = Printing.Print.CreatePDF(CboDokument.SelectedItem.DataValue, Val(ID), , , , , Printing.Enums.QryType.Cislo_Faktury, "Příjemka " & Warehouse.Prijemka.Cislo(ID) & " ")
+            ' One PDF per receipt in the list, joined by ';' as sendmail takes its attachments.
+            For i As Integer = 1 To PrijemkyCol.Count
+                NazevPDF &= Printing.Print.CreatePDF(CboDokument.SelectedItem.DataValue, PrijemkyCol(i), , , , , Printing.Enums.QryType.Cislo_Faktury, "Příjemka " & Warehouse.Prijemka.Cislo(PrijemkyCol(i)) & " ") & ";"
+            Next
             Core.NETCore.Communication.Email.MailServices.sendmail(Core.Settings.System.Email.SMTPSetting, txtEmailAdress.Text, Setting.SettingForPrint.Subject(PrintGroup), Setting.SettingForPrint.EmailBody(PrintGroup), NazevPDF)
             Try
-                ' The PDF is only needed for the attachment. Failure to delete it is ignored so it
-                ' cannot abort Print.
-                If System.IO.File.Exists(NazevPDF) Then System.IO.File.Delete(NazevPDF)
+                ' The PDFs are only needed for the attachment. Failure to delete them is ignored so
+                ' it cannot abort Print.
+                For Each Soubor As String In Split(NazevPDF, ";")
+                    If System.IO.File.Exists(Soubor) Then System.IO.File.Delete(Soubor)
+                Next
             Catch
             End Try
         End If
