@@ -75,8 +75,8 @@ Public Class Tools_ZmenaKurzu
                     ' rate 25, multiplying gives 2500 and dividing gives 4.
                     If Not Core.Setting.SettingForMenaKurz.RateDivide Then
                         ' Domestic totals are always recomputed from the _Cizi columns, so foreign
-                        ' amounts stay as they are. CboMena needs a selected item; without one the
-                        ' access throws and the error handler reports it.
+                        ' amounts stay as they are. With no currency selected in CboMena the header
+                        ' keeps its own ID_Mena_Cizi.
                         command.CommandText = "UPDATE    DOKLADY SET" & _
                                                     "								Kurz=" & Core.NETCore.Database.cSQLnum(CDbl(nmKurzNovy.Value)) & ", " & _
                                                     "					Castka_Zaklad=Castka_Zaklad_Cizi * " & Core.NETCore.Database.cSQLnum(CDbl(nmKurzNovy.Value)) & ", " & _
@@ -85,7 +85,7 @@ Public Class Tools_ZmenaKurzu
                                                     "					Castka_Zaokrouhleni=Castka_Zaokrouhleni_Cizi * " & Core.NETCore.Database.cSQLnum(CDbl(nmKurzNovy.Value)) & ", " & _
                                                     "					Castka_Zaloha=Castka_Zaloha_Cizi * " & Core.NETCore.Database.cSQLnum(CDbl(nmKurzNovy.Value)) & ", " & _
                                                     "					Castka=Castka_Cizi * " & Core.NETCore.Database.cSQLnum(CDbl(nmKurzNovy.Value)) & ", " & _
-                                                    "					ID_Mena_Cizi=" & CboMena.SelectedItem.DataValue & " " & _
+                                                    "					ID_Mena_Cizi=" & If(CboMena.SelectedItem Is Nothing, "ID_Mena_Cizi", CboMena.SelectedItem.DataValue) & " " & _
                                                     "WHERE     ID=" & iIDDoklad
                     Else
                         command.CommandText = "UPDATE    DOKLADY SET" & _
@@ -96,7 +96,7 @@ Public Class Tools_ZmenaKurzu
                                             "					Castka_Zaokrouhleni=Castka_Zaokrouhleni_Cizi / " & Core.NETCore.Database.cSQLnum(CDbl(nmKurzNovy.Value)) & ", " & _
                                             "					Castka_Zaloha=Castka_Zaloha_Cizi / " & Core.NETCore.Database.cSQLnum(CDbl(nmKurzNovy.Value)) & ", " & _
                                             "					Castka=Castka_Cizi / " & Core.NETCore.Database.cSQLnum(CDbl(nmKurzNovy.Value)) & ", " & _
-                                            "					ID_Mena_Cizi=" & CboMena.SelectedItem.DataValue & " " & _
+                                            "					ID_Mena_Cizi=" & If(CboMena.SelectedItem Is Nothing, "ID_Mena_Cizi", CboMena.SelectedItem.DataValue) & " " & _
                                             "WHERE     ID=" & iIDDoklad
                     End If
                     ' Zero affected rows means no header has this ID, which brings the warning
