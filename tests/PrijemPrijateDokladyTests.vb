@@ -428,4 +428,21 @@ Public Class PrijemPrijateDokladyTests
             Assert.Equal({"Příjemka PR-009-M1 .pdf", "Příjemka PR-009-M2 .pdf"}, Nazvy)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The receipt check (ValidacePrijmu) of an invoice whose stock item has neither a card nor a
+    ''' price lists both, and OK stays off.
+    ''' </summary>
+    <Fact>
+    Public Sub PRIJEMKY_ReceiptCheckListsAnItemWithoutCardAndPrice()
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, IDDodavatel, IDDodavatel, 1, "FP-009-VAL", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, Cizi_Kod, PrijmoutNaSklad, Mnozstvi_Prijem, Cena_MJ_PoSleve) VALUES (@ID, 1, N'X-009', 1, 2, 0)", ID)
+        Using F As New ValidacePrijmu(ID, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.KeDnesnimuPrijmu)
+            F.Show()
+            Dim Texty = Find(Of ListView)(F, "LstInfo").Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList
+            Assert.Contains("Položka X-009 nemá vazbu na kartu v systému", Texty)
+            Assert.Contains(Texty, Function(t) t.EndsWith("nemá nastavenu nákupní cenu"))
+            Assert.False(Find(Of Control)(F, "BtnOK").Enabled)
+        End Using
+    End Sub
 End Class

@@ -74,7 +74,7 @@ Public Class ValidacePrijmu
 
                 ' A zero unit price after discount is reported only for items that go to stock.
                 If Core.NETCore.Database.cSysnum(rsLoad("Cena_MJ_PoSleve") & "") = 0 And Val(rsLoad("PrijmoutNaSklad") & "") = 1 Then
-                    LstInfo.Items.Add("Položka " & Core.NETCore.Produkty.Produkt.KodProduktu(CInt(Val(rsLoad("ID_Produkt") & ""))) & " - " & Core.NETCore.Produkty.Skupina.Nazev(CInt(rsLoad("ID_Produkt") & "")) & " nemá nastavenu nákupní cenu", 0)
+                    LstInfo.Items.Add("Položka " & Core.NETCore.Produkty.Produkt.KodProduktu(CInt(Val(rsLoad("ID_Produkt") & ""))) & " - " & Core.NETCore.Produkty.Skupina.Nazev(CInt(Val(rsLoad("ID_Produkt") & ""))) & " nemá nastavenu nákupní cenu", 0)
                 End If
             End While
 
