@@ -445,4 +445,20 @@ Public Class PrijemPrijateDokladyTests
             Assert.False(Find(Of Control)(F, "BtnOK").Enabled)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' A delivery note's price detail (frmPriceInfo, as its editor's btnPriceDetail opens it) breaks
+    ''' its items down by VAT rate, in the home currency and in the foreign one.
+    ''' </summary>
+    <Fact>
+    Public Sub PRIJ_DOD_LIST_PriceDetailBreaksTheItemsDownByVAT()
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.DodaciList, IDDodavatel, IDDodavatel, 1, "DL-009-DPH", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 2, 2)
+        Value("INSERT INTO DOKLADY_Polozky (ID_DodaciList, ID_Typ, DPHSazba, Mnozstvi_Prijem, Cena_Celkem_PoSleve, Cena_Celkem_DPH, Cena_Celkem_PoSleve_Cizi, Cena_Celkem_DPH_Cizi) VALUES (@ID, 1, 21, 2, 300, 63, 150, 31.5)", ID)
+        Using F As New frmPriceInfo(ID, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Prijmuto)
+            F.Show()
+            Application.DoEvents()
+            Dim Sazby = {"Dph1", "Dph2"}.SelectMany(Function(n) Find(Of UltraGrid)(Find(Of Control)(F, n), "Grd").Rows.Cast(Of UltraGridRow).Select(Function(r) r.Cells("Sazba").Value.ToString & " " & CDbl(r.Cells("Zaklad").Value)))
+            Assert.Equal({"Sazba 21 % 300", "Sazba 21 % 150"}, Sazby)
+        End Using
+    End Sub
 End Class

@@ -79,10 +79,10 @@ Public Class frmPriceInfo
                     InfoLabel1.InfoType = InfoLabel.InfoLabelType.Message
                     InfoLabel1.SetInfoText(LocalizedString(1325), 0)
                 End If
-                Dph1.Nacist(iID, Val(ADODB_rs_("ID_Mena") & ""), Val(ADODB_rs_("ID_Mena_Cizi") & ""), Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.TUZEMSKE)
-                ' Both breakdowns get TUZEMSKE here, so Dph1 and Dph2 differ only by the Typ each
-                ' has in the designer.
-                Dph2.Nacist(iID, Val(ADODB_rs_("ID_Mena") & ""), Val(ADODB_rs_("ID_Mena_Cizi") & ""), Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.TUZEMSKE)
+                Dph1.Nacist(iID, Val(ADODB_rs_("ID_Mena") & ""), Val(ADODB_rs_("ID_Mena_Cizi") & ""), iTypZobrazeni)
+                ' Both breakdowns take the items of this document or delivery note (iTypZobrazeni), so
+                ' Dph1 and Dph2 differ only by the Typ (currency) each has in the designer.
+                Dph2.Nacist(iID, Val(ADODB_rs_("ID_Mena") & ""), Val(ADODB_rs_("ID_Mena_Cizi") & ""), iTypZobrazeni)
                 Zalohy1.Nacist(iID, Val(ADODB_rs_("ID_Kontakt") & ""), Val(ADODB_rs_("ID_Mena_Cizi") & ""))
                 ' A lock at the RelaceUhrady level makes the advances tab read-only. Otherwise any
                 ' earlier warning is cleared, since this runs again after every reload.
