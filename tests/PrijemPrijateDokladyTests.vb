@@ -404,4 +404,80 @@ Public Class PrijemPrijateDokladyTests
         End Using
         Assert.Equal(0.0, CDbl(Value("SELECT MJ_Dodano FROM DOKLADY_Prejimka WHERE ID_Doklad=@ID", ID)))
     End Sub
+
+    ' Tisk_Prijemka.vb (e-mail of an invoice's receipts), ValidacePrijmu.vb (an item without a card),
+    ' frmPriceInfo.vb (a delivery note's VAT).
+
+    ''' <summary>
+    ''' The receipts print of a received invoice (Tisk_Prijemka, as the editor's btnTiskPrijemky opens
+    ''' it), sent by e-mail only: the attachments are the invoice's two receipts.
+    ''' </summary>
+    <Fact>
+    Public Sub PRIJEMKY_AnInvoicesReceiptsAreEmailed()
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, IDDodavatel, IDDodavatel, 1, "FP-009-MAIL", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        For Each Cislo In {"PR-009-M1", "PR-009-M2"}
+            Dim IDPrijemka = CInt(Value("INSERT INTO DOKLADY_Prijemky (ID_Dodavatel, Cislo, Datum) VALUES (@ID, N'" & Cislo & "', getdate()) SELECT SCOPE_IDENTITY()", IDDodavatel))
+            Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Prijemka, Mnozstvi_Prijem) VALUES (@ID, " & IDPrijemka & ", 1)", ID)
+        Next
+        Dim IDReport As Integer
+        Using cn = Core.NETCore.Database.Connection
+            Dim cm As New SqlClient.SqlCommand("INSERT INTO PRINT_Report (ID_Skupina, Nazev, Report) VALUES (@S, N'Příjemka', @R); SELECT SCOPE_IDENTITY()", cn)
+            cm.Parameters.AddWithValue("@S", Tisk_Prijemka.PrintGroup)
+            cm.Parameters.AddWithValue("@R", Text.Encoding.UTF8.GetBytes("<Report Title=""Příjemka""><Table Name=""DOKLADY_Prijemky"" /></Report>"))
+            IDReport = CInt(cm.ExecuteScalar())
+        End Using
+        Using Server As New EmailTests.SmtpListener
+            Core.Shared.Setting.SettingForIxlezaWeb.SMTPServer = "127.0.0.1"
+            Core.Shared.Setting.SettingForIxlezaWeb.SMTPServerPort = Server.Port
+            Core.Shared.Setting.SettingForIxlezaWeb.SMTPServerMailFrom = "sklad@firma.cz"
+            Try
+                Using F As New Tisk_Prijemka(Tisk_Prijemka.TypID.Faktura, ID)
+                    F.Nacist()
+                    F.Show()
+                    Find(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(F, "ChkNetiskDoklad").Checked = True
+                    Find(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(F, "chkSendByEmail").Checked = True
+                    Find(Of Ixleza.Controls.ITextEditor)(F, "txtEmailAdress").Text = "dodavatel@example.cz"
+                    Klik(Find(Of Control)(F, "BtnTisk"))
+                End Using
+            Finally
+                Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID IN (20000019, 20000020, 20000024); DELETE FROM PRINT_Report WHERE ID=@ID", IDReport)
+            End Try
+            ' The attachment's name, as the message encodes it.
+            Dim Nazvy = Text.RegularExpressions.Regex.Matches(Assert.Single(Server.Messages).Value, "filename=""=\?utf-8\?B\?([^?]+)\?=""").Cast(Of Text.RegularExpressions.Match).Select(Function(m) Text.Encoding.UTF8.GetString(Convert.FromBase64String(m.Groups(1).Value)))
+            Assert.Equal({"Příjemka PR-009-M1 .pdf", "Příjemka PR-009-M2 .pdf"}, Nazvy)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The receipt check (ValidacePrijmu) of an invoice whose stock item has neither a card nor a
+    ''' price lists both, and OK stays off.
+    ''' </summary>
+    <Fact>
+    Public Sub PRIJEMKY_ReceiptCheckListsAnItemWithoutCardAndPrice()
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.Faktura, IDDodavatel, IDDodavatel, 1, "FP-009-VAL", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 1, 1)
+        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, ID_Typ, Cizi_Kod, PrijmoutNaSklad, Mnozstvi_Prijem, Cena_MJ_PoSleve) VALUES (@ID, 1, N'X-009', 1, 2, 0)", ID)
+        Using F As New ValidacePrijmu(ID, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.KeDnesnimuPrijmu)
+            F.Show()
+            Dim Texty = Find(Of ListView)(F, "LstInfo").Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList
+            Assert.Contains("Položka X-009 nemá vazbu na kartu v systému", Texty)
+            Assert.Contains(Texty, Function(t) t.EndsWith("nemá nastavenu nákupní cenu"))
+            Assert.False(Find(Of Control)(F, "BtnOK").Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A delivery note's price detail (frmPriceInfo, as its editor's btnPriceDetail opens it) breaks
+    ''' its items down by VAT rate, in the home currency and in the foreign one.
+    ''' </summary>
+    <Fact>
+    Public Sub PRIJ_DOD_LIST_PriceDetailBreaksTheItemsDownByVAT()
+        Dim ID = Core.NETCore.Doklady.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Core.NETCore.Doklady.Vydane.Enums.Druhy.DodaciList, IDDodavatel, IDDodavatel, 1, "DL-009-DPH", Now, Now, Now, Now, False, False, False, Now.Year, Now.Month, 1, 2, 2)
+        Value("INSERT INTO DOKLADY_Polozky (ID_DodaciList, ID_Typ, DPHSazba, Mnozstvi_Prijem, Cena_Celkem_PoSleve, Cena_Celkem_DPH, Cena_Celkem_PoSleve_Cizi, Cena_Celkem_DPH_Cizi) VALUES (@ID, 1, 21, 2, 300, 63, 150, 31.5)", ID)
+        Using F As New frmPriceInfo(ID, Core.NETCore.Doklady.Prijate.Enums.TypZobrazeniPolozek.Prijmuto)
+            F.Show()
+            Application.DoEvents()
+            Dim Sazby = {"Dph1", "Dph2"}.SelectMany(Function(n) Find(Of UltraGrid)(Find(Of Control)(F, n), "Grd").Rows.Cast(Of UltraGridRow).Select(Function(r) r.Cells("Sazba").Value.ToString & " " & CDbl(r.Cells("Zaklad").Value)))
+            Assert.Equal({"Sazba 21 % 300", "Sazba 21 % 150"}, Sazby)
+        End Using
+    End Sub
 End Class
