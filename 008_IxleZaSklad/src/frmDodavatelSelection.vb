@@ -313,7 +313,7 @@ ZMENACITACE:
                     End If
 
                 End While
-                InsBatch.CommitAndClear()
+                InsStockBatch.CommitAndClear()
             End Using
 
         Catch ex As Exception
