@@ -179,6 +179,44 @@ Public Class ZasilkyTests
     End Sub
 
     <Fact>
+    Public Sub ShipmentItem_EditedAndConfirmed_KeepsItsReasonAndSavesItsQuantity()
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_MJ_Zakladni, ID_Parent) VALUES (N'P002-A', 3, -1); SELECT SCOPE_IDENTITY()"))
+        Dim Zasilka = CInt(Value("INSERT INTO ZASILKY_DODAVATEL (ID_Kontakt, Datum, Cislo_Dod, Valid) VALUES (" & PartnerA & ", getdate(), N'DOD-9', 1); SELECT SCOPE_IDENTITY()"))
+        ' Returned without a reason (reason 6, the row a user can pick), 3 pieces.
+        Dim ID = CInt(Value("INSERT INTO ZASILKY_DODAVATEL_Polozky (ID_Zasilka, ID_Produkt, Cizi_Kod, Cizi_Nazev, ID_Duvod, Mnozstvi, MJ) VALUES (" & Zasilka & ", @ID, N'ALFA-77', N'Ložisko Alfa', 6, 3, N'ks'); SELECT SCOPE_IDENTITY()", Produkt))
+        Using F As New Seznam_Zasilky_Udodavatele
+            F.Show()
+            Application.DoEvents()
+            Dim Seznam = Find(Of Zasilky_Dodavatel)(F, "Zasilky_Dodavatel1")
+            Dim Grd = Find(Of UltraGrid)(Seznam, "Grd")
+            Grd.Selected.Rows.Clear()
+            Row(Grd, Zasilka).Selected = True
+            Dim Polozka, Zavreno As Boolean, Zobrazeno As Object = Nothing
+            Driving(Function(d, n)
+                        If TypeOf d Is Add_Zasilka_Dodavatel Then
+                            ' The item is opened from the shipment's items toolbar, then the shipment is closed.
+                            If n = 1 Then
+                                Dim Polozky = Find(Of Zasilky_Dodavatel_Polozky_Zbozi)(d, "Zasilky_Dodavatel_Polozky_Zbozi1")
+                                Row(Find(Of UltraGrid)(Polozky, "Grd"), ID).Selected = True
+                                d.BeginInvoke(New Action(Sub() ClickTool(Polozky, "Edit")))
+                            End If
+                            If Polozka AndAlso Not Zavreno Then Zavreno = True : Return Find(Of Button)(d, "BtnStorno")
+                        ElseIf TypeOf d Is Add_ZASILKY_DODAVATEL_Polozka AndAlso n = 1 Then
+                            ' Shown on its reason's row; the quantity changed to 5, OK.
+                            Dim Mnozstvi = Find(Of Ixleza.Controls.INumericEditor)(d, "nm_Bezduvodne")
+                            If Find(Of RadioButton)(d, "Opt_Bezduvodne").Checked Then Zobrazeno = Mnozstvi.Value
+                            Mnozstvi.Value = 5
+                            Polozka = True
+                            Return Find(Of Button)(d, "BtnOK")
+                        End If
+                        Return Nothing
+                    End Function, Sub() ClickTool(Seznam, "Edit"))
+            Assert.Equal(3, CInt(Zobrazeno))
+            Assert.Equal(1, CInt(Value("SELECT COUNT(*) FROM ZASILKY_DODAVATEL_Polozky WHERE ID=@ID AND ID_Duvod=6 AND Mnozstvi=5", ID)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NewShipment_MarkedSentWithThePassword_ListsAsSent()
         Using F As New Seznam_Zasilky_Udodavatele
             F.Show()

@@ -30,6 +30,16 @@ Public Class Add_ZASILKY_DODAVATEL_Polozka
 			Polozka_Produkt1.IDSkupina = Val(reader.Item("ID_Produkt") & "")
 			Polozka_Minicross1.Init(Trim(reader.Item("Cizi_Kod") & ""), Trim(reader.Item("Cizi_Nazev") & ""), "", iIDDodavatel, "")
 			Dim ID_Duvod As Double = Val(reader.Item("ID_Duvod") & "")
+			' Reasons 1 to 5 are the rows beside LblMJ_1 to LblMJ_5, and 6 is the row beside LblMJ_6.
+			' The damaged and complaint rows count one piece.
+			Select Case ID_Duvod
+				Case 1 : Opt_Nobjednano.Checked = True : nm_Neobjednano.Value = reader.Item("Mnozstvi")
+				Case 2 : Opt_Navic.Checked = True : nm_Navic.Value = reader.Item("Mnozstvi")
+				Case 3 : Opt_JinaCena.Checked = True : nm_JinaCena.Value = reader.Item("Mnozstvi")
+				Case 4 : Opt_Poskozeno.Checked = True
+				Case 5 : Opt_Reklamace.Checked = True
+				Case 6 : Opt_Bezduvodne.Checked = True : nm_Bezduvodne.Value = reader.Item("Mnozstvi")
+			End Select
 			' There is one unit label per reason row, and all of them show the item's unit.
 			LblMJ_1.text = Trim(reader.Item("MJ") & "")
 			LblMJ_2.text = Trim(reader.Item("MJ") & "")
@@ -50,6 +60,20 @@ Public Class Add_ZASILKY_DODAVATEL_Polozka
 	Private Sub Ulozit()
 		Dim ID_Duvod As Integer
 		Dim Mnozstvi As Double
+		' The reason is the checked option, numbered as in Nacist, and the quantity is the one on its row.
+		If Opt_Nobjednano.Checked Then
+			ID_Duvod = 1 : Mnozstvi = CDbl(nm_Neobjednano.Value)
+		ElseIf Opt_Navic.Checked Then
+			ID_Duvod = 2 : Mnozstvi = CDbl(nm_Navic.Value)
+		ElseIf Opt_JinaCena.Checked Then
+			ID_Duvod = 3 : Mnozstvi = CDbl(nm_JinaCena.Value)
+		ElseIf Opt_Poskozeno.Checked Then
+			ID_Duvod = 4 : Mnozstvi = Val(nm_Poskozene.Text)
+		ElseIf Opt_Reklamace.Checked Then
+			ID_Duvod = 5 : Mnozstvi = Val(nm_Reklamace.Text)
+		ElseIf Opt_Bezduvodne.Checked Then
+			ID_Duvod = 6 : Mnozstvi = CDbl(nm_Bezduvodne.Value)
+		End If
 		' This is an UPDATE by ID only, so it changes nothing if the row is gone. The unit is
 		' taken from LblMJ_1 alone; the other five labels always show the same value.
 		Dim cmdSQL As SqlClient.SqlCommand = New SqlClient.SqlCommand("UPDATE ZASILKY_DODAVATEL_Polozky " & "SET ID_Produkt=" & Polozka_Produkt1.IDSkupina & ", " & "Cizi_Kod='" & CorrectSQLString(Polozka_Minicross1.Kod, 50) & "', " & "Cizi_Nazev='" & CorrectSQLString(Polozka_Minicross1.Nazev, 300) & "', " & "ID_Zasilka=" & iIDZasilka & ", " & "ID_Duvod=" & ID_Duvod & ", " & "Mnozstvi=" & cSQLnum(Mnozstvi) & ", " & "MJ='" & CorrectSQLString(LblMJ_1.Text, 15) & "', " & "Poznamka=@Poznamka, " & "Balik='" & CorrectSQLString(TxtBalik.Text, 50) & "' " & "where ID=" & iIDPolozka, Connection)
