@@ -260,7 +260,7 @@ Partial Public Class frmOdeslatObjednavky
         Dim res As WSExchange.WSExchangeOrders.OrderRequest.OrderRequestResponse
         Dim xmlResponse As XmlDocument = New XmlDocument
 
-        Dim request As HttpWebRequest = WebRequest.Create("http://www.aci.cz/i6ws/order.asmx?op=Create")
+        Dim request As HttpWebRequest = WebRequest.Create("https://www.aci.cz/i6ws/order.asmx?op=Create")
         Dim oRequest As String = xmlSoapRequest.InnerXml.ToString()
         Dim encoding As New System.Text.UTF8Encoding()
         Dim byte1 As Byte() = encoding.GetBytes(oRequest)
