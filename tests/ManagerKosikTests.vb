@@ -144,6 +144,31 @@ Public Class ManagerKosikTests
         End Using
     End Sub
     ''' <summary>
+    ''' A basket line of a service opened for a user who may not edit prices (no right 4702): the
+    ''' prices after discount, net and with VAT, are locked, so none can be typed over.
+    ''' </summary>
+    <Fact>
+    Public Sub ServiceLinePricesLockedWithoutThePriceRight()
+        Dim Uzivatel = Insert("INSERT INTO UZIVATELE (Jmeno, Prijmeni, Je_Uzivatel) VALUES (N'Prodejce', N'Šestnáct', 1)")
+        Try
+            Using F As New Form
+                Dim Produkt As Integer
+                Dim K = Kosik(F, Produkt)
+                Dim Radek = K.Add(Produkt, 2, 0, 0, True, 120, 100, 0)
+                Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(Uzivatel, 0, -1, "Prodejce", "", False, "", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+                Using A As New IxleZa.Manager.FrmAkceSluzba(Radek, K.IDPartner, K.IDPrijemce)
+                    A.Show()
+                    For Each Pole In {"nmeCenaPoSleve_ZaMJ", "nmeCenaPoSleve_Celkem", "nmeCenaPoSleve_ZaMJ_DPH", "nmeCenaPoSleve_Celkem_DPH"}
+                        Assert.False(Find(Of Control)(A, Pole).Enabled, Pole)
+                    Next
+                End Using
+            End Using
+        Finally
+            Value("DELETE FROM UZIVATELE WHERE ID=@ID", Uzivatel)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The basket overview's "unprocessed baskets" (FrmPrehledNezpracov) counts each customer's open
     ''' basket items: a closed (state 2) or deleted item is not counted.
     ''' </summary>

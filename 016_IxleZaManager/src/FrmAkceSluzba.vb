@@ -295,6 +295,8 @@ Public Class FrmAkceSluzba
                 nm_SlevaProcenta_Dalsi.Enabled = False
                 nmeCenaPoSleve_ZaMJ.Enabled = False
                 nmeCenaPoSleve_Celkem.Enabled = False
+                nmeCenaPoSleve_ZaMJ_DPH.Enabled = False
+                nmeCenaPoSleve_Celkem_DPH.Enabled = False
             End If
 
             ' Initial focus is set only during loading. Later calls from quantity changes leave

@@ -297,6 +297,8 @@ Partial Public Class Frm_Akce
                 nm_SlevaProcenta_Dalsi.Enabled = False
                 nmeCenaPoSleve_ZaMJ.Enabled = False
                 nmeCenaPoSleve_Celkem.Enabled = False
+                nmeCenaPoSleve_ZaMJ_DPH.Enabled = False
+                nmeCenaPoSleve_Celkem_DPH.Enabled = False
             End If
 
             If nmVydat.Value > 0 Then
