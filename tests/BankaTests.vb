@@ -122,6 +122,27 @@ Public Class BankaTests
     End Sub
 
     <Fact>
+    Public Sub ZavazkyAPohledavkyPartneraPodleRole()
+        ' The partner's liabilities and receivables together (Show_ZavazkyPohledavky) for a user who
+        ' otherwise sees every centre and whose role shows the liabilities of his centre only: another
+        ' centre's liability is left out, its receivable (no receivables option) is listed.
+        Dim Role = Insert("UZIVATELE_Role", "INSERT INTO UZIVATELE_Role (Nazev) VALUES (N'Vedoucí 045')")
+        Insert("UZIVATELE_Role_Sekce", "INSERT INTO UZIVATELE_Role_Sekce (ID_Role, ID_Sekce, ID_Volba) VALUES (" & Role & ", " & CInt(Core.NETCore.Users.User.RoleSectionFilter.PrehledZavazky) & ", " & CInt(Core.NETCore.Users.User.RoleSectionOption.VedouciStrediska) & ")")
+        Value("UPDATE DOKLADY SET ID_Stredisko=2 WHERE ID=@ID", Doklad(1, "FP045-3", 300))
+        Value("UPDATE DOKLADY SET ID_Stredisko=2 WHERE ID=@ID", Doklad(2, "FV045-3", 400))
+        Dim Puvodni = Value("SELECT ID_Role FROM UZIVATELE WHERE ID=1")
+        Dim Vsechna = Value("SELECT set_VsechnaStrediska FROM UZIVATELE WHERE ID=1")
+        Value("UPDATE UZIVATELE SET ID_Role=@ID, set_VsechnaStrediska=1 WHERE ID=1", Role)
+        Try
+            Dim Grid = Otevrit(New IxleZa.Banka.frmPohledavky(Partner), "FV045-3")
+            Assert.Contains("FP045-1", Cisla(Grid))
+            Assert.DoesNotContain("FP045-3", Cisla(Grid))
+        Finally
+            Value("UPDATE UZIVATELE SET ID_Role=" & If(IsDBNull(Puvodni), "NULL", CStr(Puvodni)) & ", set_VsechnaStrediska=" & If(IsDBNull(Vsechna), "NULL", CStr(Vsechna)) & " WHERE ID=1")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UcetniPrehledy()
         ' ZAVAZKY_SEZNAM_UCETNI and POHLEDAVKY_SEZNAM_UCETNI.
         Dim Grid = Otevrit(New IxleZa.Banka.frmDRListAccounting(IxleZa.Banka.frmDRListAccounting.TypSeznamu.Zavazky), "FP045-1")

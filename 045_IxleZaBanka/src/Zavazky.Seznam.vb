@@ -347,10 +347,13 @@ Public Class Zavazky
 
                         ' Users with a role get a per-section option: PrehledPohledavky for
                         ' receivable lists and PrehledZavazky for liability lists. Each option
-                        ' wraps the query with its own restriction; Ridici adds none.
+                        ' wraps the query with its own restriction; Ridici adds none. The combined
+                        ' list (Vse) takes its receivables under the receivables option and its
+                        ' liabilities under the liabilities option, and joins the two.
                         Dim FL As User.RoleSectionOption = User.RoleSectionOption.Nic
-                        Select Case Me.iTypSeznamu
-                            Case TypSeznamu.PohledavkykUhrade, TypSeznamu.Pohledavky
+                        Dim Zaklad As String = SQLdealcision
+                        Dim SQLPohledavky As String = ""
+                            If Me.iTypSeznamu = TypSeznamu.PohledavkykUhrade OrElse Me.iTypSeznamu = TypSeznamu.Pohledavky OrElse Me.iTypSeznamu = TypSeznamu.Vse Then
                                 ' Pro pohledávky
                                 FL = User.RoleOption(CurrentConnection.mdCurrent.User.ID, User.RoleSectionFilter.PrehledPohledavky)
                                 Select Case FL
@@ -425,8 +428,13 @@ Public Class Zavazky
                                                       " WHERE ID_Stredisko =  " & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko & "  "
                                         End If
                                 End Select
+                                If Me.iTypSeznamu = TypSeznamu.Vse Then
+                                    SQLPohledavky = SQLdealcision
+                                    SQLdealcision = Zaklad
+                                End If
+                            End If
                                 'Zavazky
-                            Case TypSeznamu.Zavazky, TypSeznamu.ZavazkykUhrade
+                            If Me.iTypSeznamu = TypSeznamu.Zavazky OrElse Me.iTypSeznamu = TypSeznamu.ZavazkykUhrade OrElse Me.iTypSeznamu = TypSeznamu.Vse Then
                                 FL = User.RoleOption(CurrentConnection.mdCurrent.User.ID, User.RoleSectionFilter.PrehledZavazky)
                                 Select Case FL
 
@@ -484,7 +492,11 @@ Public Class Zavazky
                                                       " WHERE ID_Stredisko =  " & CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDStredisko & "  "
                                         End If
                                 End Select
-                        End Select
+                            End If
+                        If Me.iTypSeznamu = TypSeznamu.Vse Then
+                            SQLdealcision = "SELECT * FROM (" & SQLPohledavky & ") DTBLPOHLEDAVKY WHERE IDTyp=2 " & _
+                                            "UNION ALL SELECT * FROM (" & SQLdealcision & ") DTBLZAVAZKY WHERE IDTyp=1 "
+                        End If
                     Else
 
                         ' Without a role, only the global switch decides between all centres
