@@ -205,6 +205,37 @@ Public Class PartneriTests
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM SYSTEM_Kontakty WHERE ID > @ID", Posledni)))
     End Sub
 
+    ''' <summary>
+    ''' The partner list control (ctlPartneri) sets the owner of the selected partner (SetVlastnik)
+    ''' for a user who is no supervisor but holds the right to change owners (345), as the partner
+    ''' list window does.
+    ''' </summary>
+    <Fact>
+    Public Sub SeznamPartneru_OwnerSetByAUserWithTheOwnerRight()
+        Dim P = NewPartner("Test 046 Vlastník")
+        Dim Uzivatel = CInt(Value("INSERT INTO UZIVATELE (Jmeno, Prijmeni, Je_Uzivatel) VALUES (N'Obchodník', N'Čtyřicetšest', 1); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO UZIVATELE_Opravneni_Pristupy (ID_Uzivatel, ID_Opravneni, Authorized) VALUES (@ID, 345, 1)", Uzivatel)
+        Core.CurrentConnection.mdCurrent.User = New Core.Login.ActiveUser(Uzivatel, 0, -1, "Obchodník", "", False, "", 0, 0, LoginTypes.NamePassword, InterfaceTypes.Standard, New Collection)
+        Try
+            Using F As New Ixleza.Controls.IForm, C As New ctlPartneri With {.Dock = DockStyle.Fill}
+                F.Controls.Add(C)
+                F.Show()
+                C.Nacist()
+                C.Grd.Selected.Rows.Clear()
+                WaitRow(C.Grd, "ID", P).Selected = True
+                Dialogs(Sub() ClickTool(Toolbar(C, "IToolbar1"), "SetVlastnik"),
+                        Sub(d)
+                            Dim Seznam = d.Controls.OfType(Of ListBox).SingleOrDefault
+                            If Seznam IsNot Nothing Then Seznam.SelectedItem = Seznam.Items.Cast(Of KeyValuePair(Of Integer, String)).Single(Function(i) i.Key = 1)
+                            d.DialogResult = DialogResult.OK
+                        End Sub)
+            End Using
+            Assert.Equal("1", Value("SELECT ID_Vlastnik FROM SYSTEM_Kontakty WHERE ID=@ID", P) & "")
+        Finally
+            Value("DELETE FROM UZIVATELE_Opravneni_Pristupy WHERE ID_Uzivatel=@ID; DELETE FROM UZIVATELE WHERE ID=@ID", Uzivatel)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub KartaPartnera_ContactAddressAndBankAccountAddedOnIt()
         Dim P = NewPartner("Test 046 Karta")

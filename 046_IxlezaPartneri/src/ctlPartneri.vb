@@ -702,7 +702,7 @@ Public Class ctlPartneri
 
             Select Case e.Tool.Key
                 Case "SetVlastnik"
-                    If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(Core.NETCore.Enums.Core.Opravneni.Zbozi_Mazani_Karet) Then Exit Sub
+                    If Not Core.NETCore.Users.AccessRightManager.OveritOpravneni(345) Then Exit Sub
                     Dim newID As Integer
                     Dim i As Integer
                     newID = Core.NETCore.Users.UI.List()
