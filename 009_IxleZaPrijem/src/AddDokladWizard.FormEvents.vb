@@ -149,6 +149,13 @@ Partial Public Class AddDokladWizard
     End Function
 
     ''' <summary>
+    ''' The date of a date field, or the issue date when the field is empty.
+    ''' </summary>
+    Private Function DatumNeboVystaveni(ByVal Pole As Infragistics.Win.UltraWinSchedule.UltraCalendarCombo) As Date
+        Return CDate(If(IsDate(Pole.Value), Pole.Value, Me.DT_Vystaveni.Value))
+    End Function
+
+    ''' <summary>
     ''' Errors are only reported here, never rethrown, so the close still goes ahead even if
     ''' creating or opening the document fails. An empty due or taxable-supply date takes the
     ''' issue date.
@@ -157,7 +164,7 @@ Partial Public Class AddDokladWizard
         Try
             iID = CD.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, CType(Me.CboDruhDokladu.SelectedItem.DataValue, CD.Vydane.Enums.Druhy), Me.ctlDodavatel.IDKontakt, Me.CtlFakturuje.IDKontakt,
                 CInt(CboStredisko.SelectedItem.DataValue), TxtCisloDokladu.Text, CDate(Me.DT_Vystaveni.Value), _
-                CDate(If(IsDate(Me.DT_Splatnost.Value), Me.DT_Splatnost.Value, Me.DT_Vystaveni.Value)), CDate(If(IsDate(Me.DT_DUZP.Value), Me.DT_DUZP.Value, Me.DT_Vystaveni.Value)), CDate(Me.DT_DPH.Value), _
+                DatumNeboVystaveni(Me.DT_Splatnost), DatumNeboVystaveni(Me.DT_DUZP), CDate(Me.DT_DPH.Value), _
                 Me.ChkCiziMena.Checked, Me.ChkBezDPH.Checked, Me.chkZavazekMimoIS.Checked, CInt(Me.nm_Rok_Mesic.Value), _
                 CInt(Me.Cbo_Mesic.SelectedItem.DataValue), CInt(Me.CboMena1.SelectedItem.DataValue), CDbl(Me.nm_Kurz.Value), CDbl(Me.nm_KurzDPH.Value))
 
@@ -197,8 +204,8 @@ Partial Public Class AddDokladWizard
             ' zaloha je v programu zakladana jako Vystavena - pridana patricna strana formularove na zaloha manualne
             iID = CD.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, CD.Vydane.Enums.Druhy.Vystavena, Me.ctlDodavatel.IDKontakt, Me.CtlFakturuje.IDKontakt, _
                 CInt(CboStredisko.SelectedItem.DataValue), TxtCisloDokladu.Text, CDate(Me.DT_Vystaveni.Value), _
-                CDate(If(IsDate(Me.DT_Splatnost.Value), Me.DT_Splatnost.Value, Me.DT_Vystaveni.Value)), CDate(If(IsDate(Me.DT_DUZP.Value), Me.DT_DUZP.Value, Me.DT_Vystaveni.Value)), _
-                CDate(If(IsDate(Me.DT_DPH.Value), Me.DT_DPH.Value, Me.DT_Vystaveni.Value)), Me.ChkCiziMena.Checked, _
+                DatumNeboVystaveni(Me.DT_Splatnost), DatumNeboVystaveni(Me.DT_DUZP), _
+                DatumNeboVystaveni(Me.DT_DPH), Me.ChkCiziMena.Checked, _
                 Me.ChkBezDPH.Checked, False, CInt(Me.nm_Rok_Mesic.Value), CInt(Me.Cbo_Mesic.SelectedItem.DataValue), _
                 CInt(Me.CboMena1.SelectedItem.DataValue), CDbl(Me.nm_Kurz.Value), CDbl(Me.nm_KurzDPH.Value))
 
@@ -217,8 +224,8 @@ Partial Public Class AddDokladWizard
         Try
             iID = CD.Prijate.Doklad.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, CD.Vydane.Enums.Druhy.DodaciList, Me.ctlDodavatel.IDKontakt, Me.CtlFakturuje.IDKontakt, _
                 CInt(CboStredisko.SelectedItem.DataValue), TxtCisloDokladu.Text, CDate(Me.DT_Vystaveni.Value), _
-                CDate(If(IsDate(Me.DT_Splatnost.Value), Me.DT_Splatnost.Value, Me.DT_Vystaveni.Value)), CDate(If(IsDate(Me.DT_DUZP.Value), Me.DT_DUZP.Value, Me.DT_Vystaveni.Value)), _
-                CDate(If(IsDate(Me.DT_DPH.Value), Me.DT_DPH.Value, Me.DT_Vystaveni.Value)), Me.ChkCiziMena.Checked, _
+                DatumNeboVystaveni(Me.DT_Splatnost), DatumNeboVystaveni(Me.DT_DUZP), _
+                DatumNeboVystaveni(Me.DT_DPH), Me.ChkCiziMena.Checked, _
                 Me.ChkBezDPH.Checked, False, CInt(Me.nm_Rok_Mesic.Value), CInt(Me.Cbo_Mesic.SelectedItem.DataValue), _
                 CInt(Me.CboMena1.SelectedItem.DataValue), CDbl(Me.nm_Kurz.Value), CDbl(Me.nm_KurzDPH.Value))
 
