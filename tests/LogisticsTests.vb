@@ -167,7 +167,8 @@ Public Class LogisticsTests
                 Dim Days = DirectCast(Chart.DataSource, DataTable)
                 Assert.Equal(35, Days.Rows.Count)
                 Dim Yesterday = Days.Rows.Cast(Of DataRow).Single(Function(r) CStr(r("PeriodName")).StartsWith(Date.Today.AddDays(-1).ToString("yyyy.MM.dd")))
-                Assert.Equal(3, CInt(Yesterday("VahaSkupina")))
+                ' The night note's 100 units of 3 kg.
+                Assert.Equal(300, CInt(Yesterday("VahaSkupina")))
                 WaitIdle(F)
             End Using
         Finally
