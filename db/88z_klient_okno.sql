@@ -1,6 +1,6 @@
 -- 020 main window's telephone panes (dpPhoneLines): what a line may do in others' calls
 -- (Core.PBX.UI.CanListen/CanWhisper/CanBarge) and the call requests the exchange's helper server
--- carries out (RequestListenCall, RequestWhisperCall, RequestPickupCall, RequestTransferCall).
+-- carries out (RequestListenCall, RequestWhisperCall, RequestBargeCall, RequestPickupCall, RequestTransferCall).
 ALTER TABLE NETCOM_PhoneLines ADD CanListen int NULL, CanWhisper int NULL, CanBarge int NULL
 GO
 

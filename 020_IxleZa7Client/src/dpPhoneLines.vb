@@ -553,7 +553,7 @@ Public Class dpPhoneLines
             Case "Pickup"
                 Call Core.PBX.UI.RequestPickupCall(Core.CurrentConnection.mdCurrent.User.IDPhoneLine, CStr(DockingPanesGrid1.Selected.Rows(0).Cells("Line_Num").Value))
             Case "Barge"
-                Call Core.PBX.UI.RequestListenCall(Core.CurrentConnection.mdCurrent.User.IDPhoneLine, CStr(DockingPanesGrid1.Selected.Rows(0).Cells("Line_Num").Value))
+                Call Core.PBX.UI.RequestBargeCall(Core.CurrentConnection.mdCurrent.User.IDPhoneLine, CStr(DockingPanesGrid1.Selected.Rows(0).Cells("Line_Num").Value))
             Case Else
                 ' Transfer keys are matched case-insensitively. The prefix is stripped from the
                 ' upper-cased key, so "TransTo_205" yields "205" as the target.

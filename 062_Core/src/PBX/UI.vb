@@ -65,6 +65,11 @@ Public Class UI
         Return RequestCall(Line, Target, "Whisper")
     End Function
 
+    ''' <summary>Pozadavek, aby linka Line vstoupila do hovoru na klapce Target.</summary>
+    Public Shared Function RequestBargeCall(ByVal Line As Integer, ByVal Target As String) As Boolean
+        Return RequestCall(Line, Target, "Barge")
+    End Function
+
     ''' <summary>Pozadavek, aby linka Line prevzala hovor z klapky Target.</summary>
     Public Shared Function RequestPickupCall(ByVal Line As Integer, ByVal Target As String) As Boolean
         Return RequestCall(Line, Target, "Pickup")
