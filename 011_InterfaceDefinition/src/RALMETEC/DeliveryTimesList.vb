@@ -69,8 +69,8 @@ Public Class DeliveryTimesList
                     res = s 'tahle data jsou k zadani i pokud firmu nenajdu pruniku s dodavateli
                 Else
                     ' A candidate wins only if its slot ends before the current pick's slot
-                    ' starts, and ties keep the earlier entry.
-                    If CDate(s.GetFirstValidStartStop(ted).StopTime) < res.GetFirstValidStartStop(ted).StartTime Then
+                    ' ends, and ties keep the earlier entry.
+                    If CDate(s.GetFirstValidStartStop(ted).StopTime) < res.GetFirstValidStartStop(ted).StopTime Then
                         res = s
                     End If
                 End If
