@@ -172,9 +172,8 @@ Namespace ClassesWS
             Me.TaskName = task_name
             Me.Date_finish = date_finish
             Me.TaskPriority = task_priority
-            ' CInt on a Boolean gives -1 for True and 0 for False, so an event arrives as IsEvent
-            ' = -1, not 1. A client testing for 1 would never see an event.
-            Me.IsEvent = CInt(is_event)
+            ' An event arrives as IsEvent = 1, otherwise 0.
+            Me.IsEvent = If(is_event, 1, 0)
             Me.EventDate = event_date
             Me.Description = description
             Me.TaskGroup = task_group
