@@ -16,11 +16,7 @@ Namespace ClassesWS
         <DataMember()> OK = 1
         <DataMember()> UnknownProductCode = 2
         <DataMember()> KnownMoreItems = 9
-        ''' <summary>
-        ''' Shares 9 with KnownMoreItems, so the two cannot be told apart once sent as a number, and
-        ''' ToString may give either name.
-        ''' </summary>
-        <DataMember()> ArchivedItem = 9
+        <DataMember()> ArchivedItem = 10
     End Enum
 
 
