@@ -135,6 +135,33 @@ Public Class SyncManagerTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The saved profile's remove-spaces option shows on its own box, not on the reindex box, and
+    ''' the profile's Save tool stores it from there.
+    ''' </summary>
+    <Fact>
+    Public Sub TheRemoveSpacesOptionIsLoadedAndSavedOnItsOwnBox()
+        Dim Saved As Object = Value("SELECT Configuration FROM GLOBAL_CentralSyncConfiguration WHERE ID=-1")
+        Dim c As New Core.IxlezaSyncManagerConfiguration(-1)
+        c.RemoveSpaces = False
+        c.chkReindex = True
+        c.Save(False)
+        Value("UPDATE GLOBAL_CentralSyncConfiguration SET IsDefault=0")
+        Dim f As New IxleZa._7.SyncManager.frmSyncManager()
+        Try
+            f.Show()
+            Assert.False(TestHelpers.Find(Of Ixleza.Controls.IStandardCheckBox)(f, "chkRemoveSpace").Checked)
+            Assert.True(TestHelpers.Find(Of Ixleza.Controls.IStandardCheckBox)(f, "chkReindex").Checked)
+            Dim Bar = CType(GetType(IxleZa._7.SyncManager.frmSyncManager).GetProperty("tbProfiles", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+            GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Bar.Tools("Save")})
+            Assert.False(New Core.IxlezaSyncManagerConfiguration(-1).RemoveSpaces)
+        Finally
+            f.Close()
+            f.Dispose()
+            Value("UPDATE GLOBAL_CentralSyncConfiguration SET Configuration=@p0 WHERE ID=-1", Saved)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AnUnknownSyncUserIsNotRegistered()
         Dim c As New Core.IxlezaSyncManagerConfiguration(-1)

@@ -70,7 +70,7 @@ Partial Public Class frmSyncManager
         ' Centrální synchronizace - Sync produktů
         chkSyncBarCode.Checked = iConfig.SyncBarCode
         chkCleanBarCode.Checked = iConfig.ClearBarCode
-        chkReindex.Checked = iConfig.RemoveSpaces
+        chkRemoveSpace.Checked = iConfig.RemoveSpaces
 
 
         chkSkupiny_UniDily.Checked = iConfig.chkSkupiny_UniDily

@@ -30,7 +30,7 @@ Partial Public Class frmSyncManager
             .ProductNewsInfo = chkSyncNews.Checked
             .SyncBarCode = chkSyncBarCode.Checked
             .ClearBarCode = chkCleanBarCode.Checked
-            .RemoveSpaces = chkReindex.Checked
+            .RemoveSpaces = chkRemoveSpace.Checked
             .chkSkupiny_UniDily = chkSkupiny_UniDily.Checked
             .chkSkupiny_UniDily_Doplnit = chkSkupiny_UniDily_Doplnit.Checked
             .chkSkupiny_UniDily_Nahradit = chkSkupiny_UniDily_Nahradit.Checked
