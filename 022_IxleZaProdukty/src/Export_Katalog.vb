@@ -197,8 +197,8 @@ Public Class Export_Katalog
     End Function
 
     ''' <summary>
-    ''' Builds the ID_Typ list for both queries. Only the products box adds 1 and the services box
-    ''' adds 2; with both checked this gives "1,2".
+    ''' Builds the ID_Typ list for both queries. The products box adds 1, the services box 2, the
+    ''' sales-support box 3 and the manufactured-items box 4; with the first two this gives "1,2".
     ''' </summary>
     Private Function GetIDTypPodminka() As String
         Dim RetString As String = ""
@@ -209,6 +209,14 @@ Public Class Export_Katalog
 
         If chExportSluzby.Checked Then
             RetString = RetString & 2 & ","
+        End If
+
+        If chkExportPodporaProdeje.Checked Then
+            RetString = RetString & 3 & ","
+        End If
+
+        If chkExportVyrobky.Checked Then
+            RetString = RetString & 4 & ","
         End If
 
         ' Drops the trailing comma, e.g. "1,2," becomes "1,2".
