@@ -26,6 +26,7 @@ Public Class ProduktySkupinyTests
         Value("DELETE FROM SKLAD_Produkty_Ceny WHERE ID_Produkt" & Produkty & " OR ID_Produkt" & Nase)
         Value("DELETE FROM SKLAD_Produkty_HTMLDesc_Images WHERE IDProdukt" & Nase)
         Value("DELETE FROM SKLAD_Produkty_HTMLDesc WHERE IDProdukt" & Nase)
+        Value("DELETE FROM SKLAD_Produkty_Nahrady WHERE ID_Produkt" & Nase & " OR ID_Nahrada" & Nase)
         Value("DELETE FROM SKLAD_Produkty WHERE ID_Parent" & Nase)
         Const Dodavatel = " IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy='T022S Dodavatel')"
         Value("DELETE FROM SYSTEM_Kontakty_Cross WHERE ID_Kontakt" & Dodavatel)
@@ -124,6 +125,37 @@ Public Class ProduktySkupinyTests
              End Sub)
         Assert.Equal(D, CInt(Value("SELECT ID_Dodavatel FROM SKLAD_Produkty WHERE ID_Parent=" & G)))
         Assert.Equal("T022 Dodatek", CStr(Value("SELECT Nazev_2 FROM SKLAD_Produkty WHERE ID=" & G)))
+    End Sub
+
+    ''' <summary>
+    ''' The card's replacements tab: a replacement group that no supplier's product stands under
+    ''' offers its group card, and no product card.
+    ''' </summary>
+    <Fact>
+    Public Sub Nahrady_GroupWithoutProductOffersItsGroupCard()
+        Dim G = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, ID_Typ) VALUES ('T022R', 1, 1); SELECT SCOPE_IDENTITY()"))
+        Dim N = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, ID_Typ) VALUES ('T022RN', 1, 1); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_Produkty_Nahrady (ID_Produkt, ID_Nahrada, Poznamka) VALUES (" & G & ", " & N & ", '')")
+        Dim Skupiny As Boolean = False, Produktu As Boolean = True
+        Okna(Sub() Core.NETCore.Produkty.Skupina.GetNew.Open(G),
+             Sub(K)
+                 Find(Of Ixleza.Controls.ITabControl)(K, "tbMain").Tabs("Replacement").Selected = True
+                 Dim Nahrady = Find(Of IxleZa.Produkty.ctlReplacing)(K, "CtlReplacing1")
+                 Dim Seznam = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(Nahrady, "lstReplacing")
+                 Dim Konec = Now.AddSeconds(20)
+                 Dim Radek = Function() Seznam.Items.Cast(Of Infragistics.Win.UltraWinListView.UltraListViewItem).FirstOrDefault(Function(i) CInt(i.SubItems("IDSkupina").Value) = N)
+                 While Radek() Is Nothing AndAlso Now < Konec
+                     Application.DoEvents()
+                 End While
+                 Radek().Selected = True
+                 Application.DoEvents()
+                 Dim Bar = CType(GetType(IxleZa.Produkty.ctlReplacing).GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Nahrady), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+                 Skupiny = Bar.Tools("KartaSkupiny").SharedProps.Enabled
+                 Produktu = Bar.Tools("KartaProduktu").SharedProps.Enabled
+                 K.Close()
+             End Sub)
+        Assert.True(Skupiny)
+        Assert.False(Produktu)
     End Sub
 
     ''' <summary>

@@ -789,7 +789,7 @@ Public Class ctlReplacing
                 UltraToolbarsManager1.Tools.Item("Delete").SharedProps.Enabled = True
                 UltraToolbarsManager1.Tools.Item("Prevzit").SharedProps.Enabled = True
                 If Val(lstReplacing.SelectedItems(0).SubItems("IDSkupina").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools.Item("KartaProduktu").SharedProps.Enabled = True
+                    UltraToolbarsManager1.Tools.Item("KartaSkupiny").SharedProps.Enabled = True
 
                     btnToBasket.Enabled = True
                     ' ToDirect is offered only from level 1 upward. The original (-1) and direct
@@ -800,14 +800,14 @@ Public Class ctlReplacing
                         UltraToolbarsManager1.Tools.Item("ToDirect").SharedProps.Enabled = False
                     End If
                 Else
-                    UltraToolbarsManager1.Tools.Item("KartaProduktu").SharedProps.Enabled = False
+                    UltraToolbarsManager1.Tools.Item("KartaSkupiny").SharedProps.Enabled = False
                     UltraToolbarsManager1.Tools.Item("ToDirect").SharedProps.Enabled = False
                     btnToBasket.Enabled = False
                 End If
                 If Val(lstReplacing.SelectedItems(0).SubItems("IDProdukt").Value & "") > 0 Then
-                    UltraToolbarsManager1.Tools.Item("KartaSkupiny").SharedProps.Enabled = True
+                    UltraToolbarsManager1.Tools.Item("KartaProduktu").SharedProps.Enabled = True
                 Else
-                    UltraToolbarsManager1.Tools.Item("KartaSkupiny").SharedProps.Enabled = False
+                    UltraToolbarsManager1.Tools.Item("KartaProduktu").SharedProps.Enabled = False
                 End If
 
                 UltraToolbarsManager1.Tools.Item("ObjednatNaSklad").SharedProps.Enabled = True
