@@ -371,6 +371,27 @@ Public Class EDITests
     End Sub
 
     ''' <summary>
+    ''' The settings of the MKSoft received-documents export (its type's settings button): the default
+    ''' export folder and the domestic VAT account on the MD side are each saved as entered.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportToOtherIS_MKSoftSettingsSaveTheFolderAndTheVATAccountApart()
+        Using F As New IxleZa.EDI.FrmExport
+            F.Show()
+            Application.DoEvents()
+            Find(Of UltraComboEditor)(F, "cboExportType").Value = IxleZa.EDI.Export.ExportType.MKSoftPrijateDodaciListyXML
+            Assert.Empty(ErrorBoxes(Sub() GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(F, "btnSettings"), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)}),
+                                    Sub(D)
+                                        Find(Of Ixleza.Controls.ITextEditor)(D, "txtDefaultFolder").Text = Path.GetTempPath
+                                        Find(Of Ixleza.Controls.ITextEditor)(D, "txtTuzemskoDPH_MD").Text = "343100"
+                                        Find(Of Ixleza.Controls.IStandardButton)(D, "BtnOK").PerformClick()
+                                    End Sub))
+        End Using
+        Assert.Equal(Path.GetTempPath, IxleZa.EDI.Settings.Export.MKSoft.PrijateDoklady.DefaultExportFolder)
+        Assert.Equal("343100", IxleZa.EDI.Settings.Export.MKSoft.PrijateDoklady.PredkontaceTuzemskoDPH_MD)
+    End Sub
+
+    ''' <summary>
     ''' A supplier's Bosch invoice file (the EDI document 009 reads when a received invoice is added): items
     ''' with the discount between list and net value, each delivery note named once, the surcharges as
     ''' service items.

@@ -389,9 +389,9 @@ Public Class PrijateDoklady
 
     Public Shared Property DefaultExportFolder() As String
         Get
-            [Shared].VerifySetID(5)
+            [Shared].VerifySetID(13)
 
-            Dim Command As New SqlCommand("SELECT SET_VALUE from EDI_SETTINGS_MKSOFT with (nolock) where SET_ID=5 ", Database.Connection)
+            Dim Command As New SqlCommand("SELECT SET_VALUE from EDI_SETTINGS_MKSOFT with (nolock) where SET_ID=13 ", Database.Connection)
             Dim Value As String = Trim(Command.ExecuteScalar & "")
             Database.Close(Command)
 
@@ -405,9 +405,9 @@ Public Class PrijateDoklady
             Return Value
         End Get
         Set(ByVal Value As String)
-            [Shared].VerifySetID(5)
+            [Shared].VerifySetID(13)
 
-            Dim Command As New SqlCommand("UPDATE EDI_SETTINGS_MKSOFT SET SET_VALUE='" & Database.CorrectSQLString(Value) & "' where SET_ID=5 ", Database.Connection)
+            Dim Command As New SqlCommand("UPDATE EDI_SETTINGS_MKSOFT SET SET_VALUE='" & Database.CorrectSQLString(Value) & "' where SET_ID=13 ", Database.Connection)
             Command.ExecuteNonQuery()
             Database.Close(Command)
         End Set
