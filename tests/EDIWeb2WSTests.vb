@@ -354,6 +354,35 @@ Public Class EDIWeb2WSTests
     End Sub
 
     ''' <summary>
+    ''' ImportDokladyMP's tool that ticks the selected rows passes over a selected item row (the
+    ''' invoice's child band, which has no tick) and ticks a selected invoice row.
+    ''' </summary>
+    <Fact>
+    Public Sub Motoprofil_TickingTheSelectedRowsPassesOverAnItemRow()
+        Dim Conf = Motoprofil()
+        Directory.CreateDirectory(Path.Combine(Store, "faktury"))
+        File.WriteAllLines(Path.Combine(Store, "faktury", "MPFA-1.txt"), {Date.Today.ToString("yyyy-MM-dd") & "|340", "|MP-100|M100|4|85|Filtr"})
+        Dim Messages As New List(Of String)
+        Using Tick = CloseBoxes(Messages), F As New IxleZa.EDI.ImportDokladyMP(Supplier, IxleZa.EDI.ImportDokladyMP.ImportType.Incomming)
+            F.Show()
+            Application.DoEvents()
+            Conf(CInt(Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(F, "CboStredisko").Value))
+            Find(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(F, "dtDateFrom").Value = Date.Today.AddDays(-1)
+            Find(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(F, "dtDateTo").Value = Date.Today
+            Find(Of Ixleza.Controls.IStandardButton)(F, "btnGetEdiOnline").PerformClick()
+            Dim Grid = Find(Of Infragistics.Win.UltraWinGrid.UltraGrid)(F, "grd")
+            Assert.True(Grid.Rows.Count = 1, String.Join(" | ", Messages))
+            Dim Bar = F.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F)
+            For Each Row In {Grid.Rows(0).ChildBands(0).Rows(0), Grid.Rows(0)}
+                Row.Selected = True
+                GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {CType(Bar, Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).Tools("CheckSelected")})
+            Next
+            Assert.Equal(True, Grid.Rows(0).Cells("Selected").Value)
+        End Using
+        Assert.Empty(Messages)
+    End Sub
+
+    ''' <summary>
     ''' ImportPrijDodListyMP: the service's delivery note of today becomes a received delivery note of
     ''' our product (its code in the minicross); its line priced "*" is left out.
     ''' </summary>

@@ -658,13 +658,13 @@ Public Class ImportDokladyACI
             Case "CheckSelected"
 
                 For i As Integer = 0 To Me.grd.Selected.Rows.Count - 1
-                    Me.grd.Selected.Rows(i).Cells("Selected").Value = True
+                    If Me.grd.Selected.Rows(i).Band.Index = 0 Then Me.grd.Selected.Rows(i).Cells("Selected").Value = True
                 Next
 
             Case "UnCheckSelected"
 
                 For i As Integer = 0 To Me.grd.Selected.Rows.Count - 1
-                    Me.grd.Selected.Rows(i).Cells("Selected").Value = False
+                    If Me.grd.Selected.Rows(i).Band.Index = 0 Then Me.grd.Selected.Rows(i).Cells("Selected").Value = False
                 Next
 
         End Select

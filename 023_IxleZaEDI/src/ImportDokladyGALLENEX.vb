@@ -566,11 +566,11 @@ Public Class ImportDokladyGALLENEX
             Case "CheckSelected"
                 ' These act on rows highlighted in the grid, not on the Selected checkbox column.
                 For li = 0 To Me.grd.Selected.Rows.Count - 1
-                    grd.Selected.Rows(li).Cells("Selected").Value = True
+                    If grd.Selected.Rows(li).Band.Index = 0 Then grd.Selected.Rows(li).Cells("Selected").Value = True
                 Next
             Case "UnCheckSelected"
                 For li = 0 To Me.grd.Selected.Rows.Count - 1
-                    grd.Selected.Rows(li).Cells("Selected").Value = False
+                    If grd.Selected.Rows(li).Band.Index = 0 Then grd.Selected.Rows(li).Cells("Selected").Value = False
                 Next
         End Select
     End Sub

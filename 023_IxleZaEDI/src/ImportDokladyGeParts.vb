@@ -441,12 +441,12 @@ Public Class ImportDokladyGeParts
 
             Case "CheckSelected"
                 For i As Integer = 0 To grd.Selected.Rows.Count - 1
-                    grd.Selected.Rows(i).Cells("Selected").Value = True
+                    If grd.Selected.Rows(i).Band.Index = 0 Then grd.Selected.Rows(i).Cells("Selected").Value = True
                 Next
 
             Case "UnCheckSelected"
                 For i As Integer = 0 To grd.Selected.Rows.Count - 1
-                    grd.Selected.Rows(i).Cells("Selected").Value = False
+                    If grd.Selected.Rows(i).Band.Index = 0 Then grd.Selected.Rows(i).Cells("Selected").Value = False
                 Next
 
         End Select

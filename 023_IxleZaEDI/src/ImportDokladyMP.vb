@@ -386,7 +386,8 @@ Public Class ImportDokladyMP
     End Sub
 
     ''' <summary>
-    ''' Keys must match the tool keys set in the designer. Rows covers only top-level document rows.
+    ''' Keys must match the tool keys set in the designer. Rows covers only top-level document rows,
+    ''' and selected item rows, which have no Selected cell, are passed over.
     ''' These buttons do not update the import button's enabled state.
     ''' </summary>
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
@@ -401,11 +402,11 @@ Public Class ImportDokladyMP
                 Next
             Case "CheckSelected"
                 For i As Integer = 0 To Me.grd.Selected.Rows.Count - 1
-                    Me.grd.Selected.Rows.Item(i).Cells("Selected").Value = True
+                    If Me.grd.Selected.Rows.Item(i).Band.Index = 0 Then Me.grd.Selected.Rows.Item(i).Cells("Selected").Value = True
                 Next
             Case "UnCheckSelected"
                 For i As Integer = 0 To Me.grd.Selected.Rows.Count - 1
-                    Me.grd.Selected.Rows.Item(i).Cells("Selected").Value = False
+                    If Me.grd.Selected.Rows.Item(i).Band.Index = 0 Then Me.grd.Selected.Rows.Item(i).Cells("Selected").Value = False
                 Next
         End Select
     End Sub

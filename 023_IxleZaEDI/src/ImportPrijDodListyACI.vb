@@ -565,11 +565,11 @@ Public Class ImportPrijDodListyACI
                 Next
             Case "CheckSelected"
                 For griI = 0 To grd.Selected.Rows.Count - 1
-                    grd.Selected.Rows(griI).Cells("Selected").Value = True
+                    If grd.Selected.Rows(griI).Band.Index = 0 Then grd.Selected.Rows(griI).Cells("Selected").Value = True
                 Next
             Case "UnCheckSelected"
                 For griI = 0 To grd.Selected.Rows.Count - 1
-                    grd.Selected.Rows(griI).Cells("Selected").Value = False
+                    If grd.Selected.Rows(griI).Band.Index = 0 Then grd.Selected.Rows(griI).Cells("Selected").Value = False
                 Next
         End Select
     End Sub

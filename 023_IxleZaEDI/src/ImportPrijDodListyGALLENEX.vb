@@ -406,11 +406,11 @@ Public Class ImportPrijDodListyGALLENEX
                 Next
             Case "CheckSelected"
                 For i = 0 To grd.Selected.Rows.Count - 1
-                    grd.Selected.Rows(i).Cells("Selected").Value = True
+                    If grd.Selected.Rows(i).Band.Index = 0 Then grd.Selected.Rows(i).Cells("Selected").Value = True
                 Next
             Case "UnCheckSelected"
                 For i = 0 To grd.Selected.Rows.Count - 1
-                    grd.Selected.Rows(i).Cells("Selected").Value = False
+                    If grd.Selected.Rows(i).Band.Index = 0 Then grd.Selected.Rows(i).Cells("Selected").Value = False
                 Next
         End Select
     End Sub

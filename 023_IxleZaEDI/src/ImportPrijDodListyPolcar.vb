@@ -588,11 +588,11 @@ Public Class ImportPrijDodListyPolcar
                 Next
             Case "CheckSelected"
                 For idx As Integer = 0 To grd.Selected.Rows.Count - 1
-                    grd.Selected.Rows(idx).Cells("Selected").Value = True
+                    If grd.Selected.Rows(idx).Band.Index = 0 Then grd.Selected.Rows(idx).Cells("Selected").Value = True
                 Next
             Case "UnCheckSelected"
                 For idx As Integer = 0 To grd.Selected.Rows.Count - 1
-                    grd.Selected.Rows(idx).Cells("Selected").Value = False
+                    If grd.Selected.Rows(idx).Band.Index = 0 Then grd.Selected.Rows(idx).Cells("Selected").Value = False
                 Next
 
         End Select
