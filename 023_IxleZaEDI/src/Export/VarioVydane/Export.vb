@@ -108,7 +108,7 @@ Public Class Export
                         "DOKLADY.VariabilniSymbol as vsymbol, " & _
                         "DOKLADY.KonstantniSymbol as ksymbol, " & _
                         "DOKLADY.Cislo_Dokladu as cislo, " & _
-                        "CASE WHEN (DOKLADY.ID_DruhDokladu = 1 OR DOKLADY.ID_DruhDokladu = 6) AND DOKLADY.StornoDoklad = 0 THEN 'issuedInvoice' WHEN DOKLADY.ID_DruhDokladu = 1 AND DOKLADY.StornoDoklad = 1 THEN " & IIf(dobropis = True, "'issuedCreditNotice'", "'issuedCorrectiveTax'") & " WHEN DOKLADY.ID_DruhDokladu = 8 THEN " & IIf(dobropis = True, "'issuedCreditNotice'", "'issuedCorrectiveTax'") & " ELSE '--' END as typ, " & _
+                        "CASE WHEN (DOKLADY.ID_DruhDokladu = 1 OR DOKLADY.ID_DruhDokladu = 6) AND DOKLADY.StornoDoklad = 0 THEN 'issuedInvoice' WHEN (DOKLADY.ID_DruhDokladu = 1 OR DOKLADY.ID_DruhDokladu = 6) AND DOKLADY.StornoDoklad = 1 THEN " & IIf(dobropis = True, "'issuedCreditNotice'", "'issuedCorrectiveTax'") & " WHEN DOKLADY.ID_DruhDokladu = 8 THEN " & IIf(dobropis = True, "'issuedCreditNotice'", "'issuedCorrectiveTax'") & " ELSE '--' END as typ, " & _
                         "CASE WHEN (DOKLADY.ID_DruhDokladu = 1 OR DOKLADY.ID_DruhDokladu = 6) THEN 'Fakturujeme Vám zboží a služby dle Vaší objednávky' WHEN DOKLADY.StornoDoklad = 1 THEN 'Fakturujeme Vám zboží a služby dle Vaší objednávky' WHEN DOKLADY.ID_DruhDokladu = 8 THEN " & IIf(dobropis = True, "'Dobropis k daňovému dokladu'", "'Fakturujeme Vám zboží a služby dle Vaší objednávky'") & " ELSE '--' END as typtext, " & _
                         "DOKLADY.ID as id, " & _
                         "DOKLADY.ID_Kontakt as firmaid, " & _
@@ -367,10 +367,9 @@ Public Class Export
                 'tvorba insert stringu dokladu
                 Select Case docs.Item(i).TypFaktury
                     ' TypFaktury comes from the query column typ. Non-storno documents of kind 1
-                    ' or 6 are issuedInvoice. Storno documents of kind 1 and all documents of kind
-                    ' 8 are issuedCorrectiveTax, because dobropis is False when the query is
-                    ' built, so issuedCreditNotice never occurs. Storno documents of kind 6 get
-                    ' '--' and match no Case.
+                    ' or 6 are issuedInvoice. Storno documents of kind 1 or 6 and all documents of
+                    ' kind 8 are issuedCorrectiveTax, because dobropis is False when the query is
+                    ' built, so issuedCreditNotice never occurs.
                     Case "issuedInvoice"
 
                         ' Text values are quoted with apostrophes doubled. An extra space is
