@@ -246,6 +246,35 @@ Public Class NabidkyTests
     End Sub
 
     <Fact>
+    Public Sub NabidkaOdberateliVCiziMene()
+        ' A customer offer in euros at 25.4: a text item added on its card prices at that rate.
+        Core.NETCore.Nabidky.Odberatele.Nabidka.SetNew(IxleZa.Nabidky.Odberatele.PCLNabidky.GetNew)
+        Dim ID = Core.NETCore.Nabidky.Odberatele.Nabidka.Create(Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo, Partneri(1), Partneri(1), 1, 1, 1, Now)
+        Value("UPDATE NABIDKY SET ID_Mena_Cizi=2, Kurz=25.4 WHERE ID=@ID", ID)
+        Dim F As New IxleZa.Nabidky.Odberatele.FrmNabidky
+        F.Show()
+        Dim Seznam = Find(Of IxleZa.Nabidky.Odberatele.Nabidky)(F, "NABIDKY1")
+        Vybrat(Find(Of UltraGrid)(Seznam, "Grd"), ID)
+        Dim Kurz As Double = 0
+        Dialogs(Sub() ClickTool(Seznam, "Edit"),
+                Sub(D)
+                    Select Case D.GetType.Name
+                        Case "NabidkaOdberatel"
+                            ClickTool(Find(Of IxleZa.Nabidky.Odberatele.Nabidka_Polozky)(D, "Nabidka_Polozky1"), "Add_Text")
+                            Find(Of Button)(D, "BtnStorno").PerformClick()
+                        Case "Add_Polozka_text"
+                            Kurz = Find(Of IxleZa.Vydej.ctlCeny)(D, "CtlCeny1").Kurz
+                            Find(Of Control)(D, "TxtPolozka").Text = "Doprava 036"
+                            Find(Of Ixleza.Controls.INumericEditor)(D, "nm_MJ_PredSlevou_BezDPH").Value = 10
+                            Find(Of Button)(D, "BtnOK").PerformClick()
+                        Case Else
+                            Throw New Exception(D.GetType.Name & ": " & Zprava(D))
+                    End Select
+                End Sub)
+        Assert.Equal(25.4, Kurz)
+    End Sub
+
+    <Fact>
     Public Sub NabidkaOdberateliBezOdberatele()
         ' A customer offer is not started without a customer: OK with no partner warns; cancelling
         ' the dialog then leaves no offer.

@@ -213,6 +213,18 @@ Public Class PersonalistikaTests
         End Try
     End Sub
 
+    ''' <summary>The card shows the stored birth region in its own field.</summary>
+    <Fact>
+    Public Sub Zamestnanci_TheCardShowsTheBirthRegion()
+        Dim ID = NewZamestnanec("6006063456", "Eva", "Malá")
+        Value("UPDATE UZIVATELE SET Misto_Narozeni=N'Brno', Kraj_Narozeni=N'Jihomoravský' WHERE ID=@ID", ID)
+        Using Karta As New Zamestnanci.frmZamestnanec(ID, False)
+            Karta.Show()
+            Application.DoEvents()
+            Assert.Equal("Jihomoravský", Find(Of Control)(Karta, "tNarozeniKraj").Text)
+        End Using
+    End Sub
+
     ''' <summary>A stored foreign account, edited on the card and saved unchanged, keeps its bank.</summary>
     <Fact>
     Public Sub Zamestnanci_AForeignAccountSavedOnTheCardKeepsItsBank()

@@ -287,6 +287,19 @@ Public Class UctoTests
     End Sub
 
     <Fact>
+    Public Sub UCTO_NASTROJE_RepostingContractsRefreshesAContractDocumentsEntries()
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, ID_TypDokladu, ID_DruhDokladu, UCT_Mesic, UCT_Rok) VALUES ('SM-UCTO-1', '20260305', 2, 15555, 3, 2026); SELECT SCOPE_IDENTITY()"))
+        Try
+            Value("INSERT INTO UCTO_Denik (ID_Doklad, Datum, UCT_MD, UCT_MD_Raw, UCT_DL, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka, Text) VALUES " &
+                  "(@ID, '20260301', '000-000-311901-000', '311000', '000-000-604901-000', '604000', 100, 100, N'Smlouva')", Doklad)
+            Nastroje(2026, 3, "chkSmlouvy")
+            Assert.Equal("311901|05.03.2026", Value("SELECT UCT_MD_Raw + '|' + convert(varchar(10), Datum, 104) FROM UCTO_Denik WHERE ID_Doklad=@ID", Doklad))
+        Finally
+            Value("DELETE FROM UCTO_Denik WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UCTO_NASTROJE_TheRateRefreshGivesAMonthsForeignVatEntriesTheRateOfTheirDay()
         Value("INSERT INTO GLOBAL_KurzyMen (ID_Mena, Datum, Kurz, Kurz_Mnozstvi) VALUES (2, '20260301', 25.1, 1), (2, '20260310', 25.3, 1), (2, '20260320', 25.5, 1)")
         Dim Zapis = CInt(Value("INSERT INTO UCTO_DPH (ID_Doklad, Datum, ID_Mena, Kurz) VALUES (-901, '20260312', 2, 1); SELECT SCOPE_IDENTITY()"))
@@ -690,6 +703,30 @@ Public Class UctoTests
             For Each ID In Doklady
                 Value("DELETE FROM DOKLADY_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", ID)
             Next
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub KONTROLNI_HLASENI_AReceivedEuInvoiceGoesToA2AtItsBaseWithoutVat()
+        Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC, Stat) VALUES (N'Dodavatel EU KH test', 'DE123456789', 6); SELECT SCOPE_IDENTITY()"))
+        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, Datum_Prijeti, Datum_ZdanPlneni, ID_Kontakt, ID_TypDokladu, ID_DruhDokladu) VALUES ('FP-KH-EU', getdate(), getdate(), getdate(), @ID, 1, 1); SELECT SCOPE_IDENTITY()", Partner))
+        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, DPHSazba, Cena_Celkem_PoSleve, Cena_Celkem_DPH) VALUES (@ID, 21, 1000, 210)", Doklad)
+        Dim Hlaseni As Integer = -1
+        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+            Using F = Open(New frmKontrolniHlaseni)
+                Hlaseni = NoveHlaseni(F)
+                Dim Radek = Find(Of UltraGrid)(Find(Of ctlA2)(F, "CtlA2"), "GrdA2").Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID_Doklad").Value) = Doklad)
+                Assert.Equal(1000D, CDec(Radek.Cells("Zaklad21").Value))
+            End Using
+            ' Section C: the base of A2.
+            Assert.Equal(1000D, CDec(Value("SELECT Zaklady_Dane_A2 FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Sekce=9 AND ID_Kontrolni_Hlaseni=@ID", Hlaseni)))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Kultura
+            Value("DELETE FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=@ID; DELETE FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)
+            Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
             Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
         End Try
     End Sub

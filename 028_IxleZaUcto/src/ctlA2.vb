@@ -94,8 +94,8 @@ Public Class ctlA2
     ''' through.
     ''' </summary>
     Public Function GetViewQuery(ByVal isSmazano As Integer) As String
-        ' Bases are derived from VAT-inclusive line totals, e.g. items at 21% summing 121.00 with
-        ' VAT 21.00 give Zaklad21 100.00 and Dan21 21.00.
+        ' Bases are the line totals net of VAT, e.g. items at 21% summing 100.00 with VAT 21.00
+        ' give Zaklad21 100.00 and Dan21 21.00.
         qryA2 = "" & vbLf & _
         "select  " + vbLf + _
         "kh.ID, " + vbLf + _
@@ -123,9 +123,9 @@ Public Class ctlA2
         "left join a_Ciselnik on a_Ciselnik.ID  = k.Stat" + vbLf + _
         "left join a_Ciselnik_Staty_Skupiny on a_Ciselnik_Staty_Skupiny.ID_Stat = k.Stat" + vbLf + _
         "left join a_Ciselnik_CIS_SkupinyStatu on a_Ciselnik_CIS_SkupinyStatu.ID = a_Ciselnik_Staty_Skupiny.ID_Skupina" + vbLf + _
-        "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) - sum(Cena_Celkem_DPH) as zaklad, sum(Cena_Celkem_DPH) as dan  from DOKLADY_Polozky where DPHSazba = 21 group by id_doklad ) DPH21 on d.ID = DPH21.ID_Doklad " + vbLf + _
-        "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) - sum(Cena_Celkem_DPH) as zaklad, sum(Cena_Celkem_DPH) as dan from DOKLADY_Polozky where DPHSazba = 15 group by id_doklad ) DPH15 on d.ID = DPH15.ID_Doklad " + vbLf + _
-        "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) - sum(Cena_Celkem_DPH) as zaklad, sum(Cena_Celkem_DPH) as dan from DOKLADY_Polozky where DPHSazba = 10 group by id_doklad ) DPH10 on d.ID = DPH10.ID_Doklad  " + vbLf + _
+        "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) as zaklad, sum(Cena_Celkem_DPH) as dan  from DOKLADY_Polozky where DPHSazba = 21 group by id_doklad ) DPH21 on d.ID = DPH21.ID_Doklad " + vbLf + _
+        "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) as zaklad, sum(Cena_Celkem_DPH) as dan from DOKLADY_Polozky where DPHSazba = 15 group by id_doklad ) DPH15 on d.ID = DPH15.ID_Doklad " + vbLf + _
+        "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) as zaklad, sum(Cena_Celkem_DPH) as dan from DOKLADY_Polozky where DPHSazba = 10 group by id_doklad ) DPH10 on d.ID = DPH10.ID_Doklad  " + vbLf + _
         "left join (select id_Doklad, sum(Cena_Celkem_PoSleve) as Zaklad, ((sum(Cena_Celkem_PoSleve) / 100) * 21) as Dan from DOKLADY_Polozky where DPHSazba = 0 group by id_doklad ) DPH0 on d.ID = DPH0.ID_Doklad  " + vbLf + _
         "where kh.ID_Kontrolni_Hlaseni =" & IDKh & " and kh.ID_Sekce =" & Sekce.A2
 

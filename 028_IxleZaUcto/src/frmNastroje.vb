@@ -204,7 +204,7 @@ Public Class frmNastroje
         If chkSmlouvy.Checked Then
             rs.Open("SELECT ID FROM   DOKLADY with (nolock) WHERE  UCT_Mesic=" & CInt(CboMesic.SelectedItem.DataValue) & " AND " & _
              "       UCT_Rok=" & CInt(cboRok.SelectedItem.DataValue) & " AND " & _
-             "       ID_DruhDokladu=" & Core.NETCore.Doklady.Vydane.Enums.Druhy.Factoring & " " & _
+             "       ID_DruhDokladu=" & Core.Shared.Doklady.Enums.Druhy.Smlouva & " " & _
              "       ", Core.CurrentConnection.mdCurrent.ADO, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
             Do While Not rs.EOF

@@ -67,7 +67,7 @@ Partial Public Class frmZamestnanec
                         cboTitulZa.Text = .Item("Titul_Za") & ""
                         Ciselnik.FillList(11009, cboDopravaDoZamestnani, 1, IIf(Not IsDBNull(.Item("Doprava")), .Item("Doprava"), -1), False, " ", enums_CntrSortType.None, enums_CntrSortOrder.Ascending)
 
-                        tNarozeniKraj.Text = .Item("Misto_Narozeni") & ""
+                        tNarozeniKraj.Text = .Item("Kraj_Narozeni") & ""
                         tTBKraj.Text = .Item("Trvb_Kraj") & ""
                         tPBKraj.Text = .Item("Prcb_Kraj") & ""
 

@@ -22,7 +22,7 @@ Public Class Add_Polozka_text
     Dim iReadOnly As Boolean = False
     Dim iReadOnlyMsg As String = ""
 
-    Public Sub New(ByVal ID As Integer, ByVal IDNabidka As Integer, ByVal IDMena As Integer, ByVal IDMenaCizi As Integer, ByVal IDKontakt As Integer, ByVal Kurz As Integer, ByVal AddNewMode As Boolean, ByVal isReadOnly As Boolean, ByVal isReadOnlyMsg As String)
+    Public Sub New(ByVal ID As Integer, ByVal IDNabidka As Integer, ByVal IDMena As Integer, ByVal IDMenaCizi As Integer, ByVal IDKontakt As Integer, ByVal Kurz As Double, ByVal AddNewMode As Boolean, ByVal isReadOnly As Boolean, ByVal isReadOnlyMsg As String)
 
         ' Volání vyžadováno návrhářem.
         InitializeComponent()

@@ -208,9 +208,7 @@ Namespace Odberatele
                 Case NETCore.Doklady.Vydane.Enums.TypPolozky.Text
 
                     Dim IDPolozky As Integer = NETCore.Database.NewID("NABIDKY_Polozky")
-                    ' The text dialog receives the rate as an Integer. CInt rounds half to even,
-                    ' so 25.4 becomes 25 and 2.5 becomes 2.
-                    Dim frm As New Add_Polozka_text(IDPolozky, iIDNabidka, iIDMena, iIDMenaCizi, iIDKontakt, CInt(iKurz), True, False, "")
+                    Dim frm As New Add_Polozka_text(IDPolozky, iIDNabidka, iIDMena, iIDMenaCizi, iIDKontakt, iKurz, True, False, "")
                     Dim res As DialogResult = frm.ShowDialog()
                     If res = Windows.Forms.DialogResult.OK Then
                         Nacist()
@@ -246,7 +244,7 @@ Namespace Odberatele
                     End If
                 Case NETCore.Doklady.Vydane.Enums.TypPolozky.Text
 
-                    Dim frm As New Add_Polozka_text(CType(Grd.Selected.Rows(0).Cells("ID").Value, Integer), iIDNabidka, iIDMena, iIDMenaCizi, iIDKontakt, CInt(iKurz), False, False, "")
+                    Dim frm As New Add_Polozka_text(CType(Grd.Selected.Rows(0).Cells("ID").Value, Integer), iIDNabidka, iIDMena, iIDMenaCizi, iIDKontakt, iKurz, False, False, "")
                     Dim res As DialogResult = frm.ShowDialog()
                     If res = Windows.Forms.DialogResult.OK Then
                         Nacist()
