@@ -667,8 +667,9 @@ Public Class UctoTests
     End Function
 
     <Fact>
-    Public Sub KONTROLNI_HLASENI_ANewStatementSortsTheMonthsIssuedInvoicesIntoSectionsA4AndA5()
+    Public Sub KONTROLNI_HLASENI_ANewStatementSortsTheMonthsInvoicesIntoSectionsA4A5AndA2()
         Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC, Stat) VALUES (N'Odběratel KH test', 'CZ11223344', 5); SELECT SCOPE_IDENTITY()"))
+        Dim Dodavatel = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC, Stat) VALUES (N'Dodavatel EU KH test', 'DE123456789', 6); SELECT SCOPE_IDENTITY()"))
         Dim Doklady As New List(Of Integer)
         Dim Hlaseni As Integer = -1
         Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
@@ -679,10 +680,16 @@ Public Class UctoTests
                 Value("INSERT INTO DOKLADY_DPH (ID_Doklad, Sazba, Zaklad, Dan, SDani) VALUES (@ID, 21, " & Castka & ", " & Castka * 21 / 100 & ", " & Castka * 121 / 100 & ")", ID)
                 Doklady.Add(ID)
             Next
+            ' A received invoice from an EU supplier goes to A2 at its base: its line of 1000 is net of VAT.
+            Dim Prijata = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, Datum_Prijeti, Datum_ZdanPlneni, ID_Kontakt, ID_TypDokladu, ID_DruhDokladu) VALUES ('FP-KH-EU', getdate(), getdate(), getdate(), @ID, 1, 1); SELECT SCOPE_IDENTITY()", Dodavatel))
+            Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, DPHSazba, Cena_Celkem_PoSleve, Cena_Celkem_DPH) VALUES (@ID, 21, 1000, 210)", Prijata)
+            Doklady.Add(Prijata)
             ' The month's bounds are text that the Czech system reads as dates.
             Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
             Using F = Open(New frmKontrolniHlaseni)
                 Hlaseni = NoveHlaseni(F)
+                Dim A2 = Find(Of UltraGrid)(Find(Of ctlA2)(F, "CtlA2"), "GrdA2").Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID_Doklad").Value) = Prijata)
+                Assert.Equal(1000D, CDec(A2.Cells("Zaklad21").Value))
                 ' A manual base of section C with decimals, filtered, reads back whole.
                 Dim Taby = Find(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(F, "tbMain")
                 Taby.SelectedTab = Taby.Tabs.Cast(Of Infragistics.Win.UltraWinTabControl.UltraTab).Single(Function(t) t.Text = "C.")
@@ -697,37 +704,14 @@ Public Class UctoTests
             Assert.Equal("5", Value("SELECT convert(varchar(10), ID_Sekce) FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=" & Hlaseni & " AND ID_Dokladu=@ID", Doklady(1)))
             ' Section C: the bases of A4 and A5 at the standard rate.
             Assert.Equal(21000D, CDec(Value("SELECT Zaklady_Dane_A4_A5_ZS FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Sekce=9 AND ID_Kontrolni_Hlaseni=@ID", Hlaseni)))
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = Kultura
-            Value("DELETE FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=@ID; DELETE FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)
-            For Each ID In Doklady
-                Value("DELETE FROM DOKLADY_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", ID)
-            Next
-            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub KONTROLNI_HLASENI_AReceivedEuInvoiceGoesToA2AtItsBaseWithoutVat()
-        Dim Partner = CInt(Value("INSERT INTO SYSTEM_Kontakty (NazevFirmy, DIC, Stat) VALUES (N'Dodavatel EU KH test', 'DE123456789', 6); SELECT SCOPE_IDENTITY()"))
-        Dim Doklad = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, Datum_Prijeti, Datum_ZdanPlneni, ID_Kontakt, ID_TypDokladu, ID_DruhDokladu) VALUES ('FP-KH-EU', getdate(), getdate(), getdate(), @ID, 1, 1); SELECT SCOPE_IDENTITY()", Partner))
-        Value("INSERT INTO DOKLADY_Polozky (ID_Doklad, DPHSazba, Cena_Celkem_PoSleve, Cena_Celkem_DPH) VALUES (@ID, 21, 1000, 210)", Doklad)
-        Dim Hlaseni As Integer = -1
-        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
-        Try
-            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
-            Using F = Open(New frmKontrolniHlaseni)
-                Hlaseni = NoveHlaseni(F)
-                Dim Radek = Find(Of UltraGrid)(Find(Of ctlA2)(F, "CtlA2"), "GrdA2").Rows.Cast(Of UltraGridRow).Single(Function(r) CInt(r.Cells("ID_Doklad").Value) = Doklad)
-                Assert.Equal(1000D, CDec(Radek.Cells("Zaklad21").Value))
-            End Using
-            ' Section C: the base of A2.
             Assert.Equal(1000D, CDec(Value("SELECT Zaklady_Dane_A2 FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Sekce=9 AND ID_Kontrolni_Hlaseni=@ID", Hlaseni)))
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = Kultura
             Value("DELETE FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=@ID; DELETE FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)
-            Value("DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", Doklad)
-            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", Partner)
+            For Each ID In Doklady
+                Value("DELETE FROM DOKLADY_DPH WHERE ID_Doklad=@ID; DELETE FROM DOKLADY_Polozky WHERE ID_Doklad=@ID; DELETE FROM DOKLADY WHERE ID=@ID", ID)
+            Next
+            Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID OR ID=" & Dodavatel, Partner)
         End Try
     End Sub
 

@@ -196,6 +196,8 @@ Partial Public Class frmKontrolniHlaseni
             CMD.ExecuteNonQuery()
 
         End If
+        NETCore.Database.Close(CMD)
+        NETCore.Database.Close(CMD2)
 
     End Sub
 
