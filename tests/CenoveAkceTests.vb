@@ -25,6 +25,7 @@ Public Class CenoveAkceTests
         Value("DELETE FROM SKLAD_Produkty_Akce_Polozky WHERE ID_Akce > @ID", Posledni)
         Value("DELETE FROM SKLAD_Produkty_Akce_SPEC WHERE IDAkce > @ID", Posledni)
         Value("DELETE FROM SKLAD_Produkty_Akce_SPEC_Podminky WHERE ID_Akce > @ID", Posledni)
+        Value("DELETE FROM SKLAD_Produkty_Akce_SPEC_Cerpani WHERE ID_Akce > @ID", Posledni)
         Value("DELETE FROM SKLAD_Produkty_Akce WHERE ID > @ID", Posledni)
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE 'T022G%'")
         Value("DELETE FROM SYSTEM_Kontakty_SeznamKontaktu WHERE ObsahKontaktu LIKE 't022g@%'")
@@ -138,6 +139,16 @@ Public Class CenoveAkceTests
             F.Show()
             Assert.StartsWith("T022G3 ", Find(Of UltraGrid)(Find(Of Control)(F, "CtlPPPodminky1"), "Grd").Rows(0).Cells("Polozka").Value & "")
         End Using
+    End Sub
+
+    ''' <summary>The partner's answer to an item evaluated per order changes the record of that order alone.</summary>
+    <Fact>
+    Public Sub SetActionSpecStatus_OrderKeepsTheOtherOrdersRecord()
+        Dim ID = CInt(Value("INSERT INTO SKLAD_Produkty_Akce (Nazev, Datum_Od, Datum_Do, IDTyp) VALUES ('T022G Cerpani', '2026-12-01', '2026-12-31', 2); SELECT SCOPE_IDENTITY()"))
+        Value("INSERT INTO SKLAD_Produkty_Akce_SPEC_Cerpani (ID_Partner, ID_Akce, ID_Spec, ID_Order, Prijato, Odmitnuto, DocasnyZaznam) VALUES (1, @ID, 5, 11, 1, 0, 0), (1, @ID, 5, 12, 0, 0, 0)", ID)
+        Core.Shared.NETCore.Marketing.CenoveAkce.SetActionSpecStatus(1, ID, 5, InterfaceDefinition.Marketing.Enums.SpecItemEvaluationTypes.OneOrder, 12, InterfaceDefinition.Marketing.Enums.SpecItemReservationStatus.Odmitnuto, False)
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM SKLAD_Produkty_Akce_SPEC_Cerpani WHERE ID_Akce=@ID AND ID_Order=11 AND Prijato=1 AND Odmitnuto=0", ID)))
+        Assert.Equal(1, CInt(Value("SELECT count(*) FROM SKLAD_Produkty_Akce_SPEC_Cerpani WHERE ID_Akce=@ID AND ID_Order=12 AND Odmitnuto=1", ID)))
     End Sub
 
     <Fact>

@@ -552,7 +552,7 @@ Namespace NETCore.Marketing
                         ' Only 1 or 0 is ever spliced into the text, taken from the enum
                         ' comparison and the Boolean. Any status other than Yes or No writes 0 to
                         ' both prijato and odmitnuto.
-                        sb.AppendLine("	" & "update sklad_produkty_akce_spec_cerpani set id_order=@IDOrder, prijato=" & IIf(Status = SpecItemReservationStatus.Akceptovano, "1", "0") & ", odmitnuto=" & IIf(Status = SpecItemReservationStatus.Odmitnuto, "1", "0") & ", docasnyzaznam=" & IIf(DocasnyZazam, "1", "0") & ", vlozeno=GETDATE() where id_partner=@IDPartner and id_akce=@IDAkce and id_spec=@IDSpec")
+                        sb.AppendLine("	" & "update sklad_produkty_akce_spec_cerpani set id_order=@IDOrder, prijato=" & IIf(Status = SpecItemReservationStatus.Akceptovano, "1", "0") & ", odmitnuto=" & IIf(Status = SpecItemReservationStatus.Odmitnuto, "1", "0") & ", docasnyzaznam=" & IIf(DocasnyZazam, "1", "0") & ", vlozeno=GETDATE() where id_partner=@IDPartner and id_akce=@IDAkce and id_spec=@IDSpec and id_order=@IDOrder")
                         sb.AppendLine("end")
                         sb.AppendLine("else")
                         sb.AppendLine("begin")
