@@ -280,6 +280,17 @@ Public Class VydejkaEditorTests
         Assert.Equal("T052F-6  (8), T052F-7  (4)", Zpravy.First)
     End Sub
 
+    ''' <summary>An item of a product with a surcharge brings the surcharge's line onto the same note.</summary>
+    <Fact>
+    Public Sub CreateItem_AddsTheProductsSurchargeToTheNote()
+        Dim P = Produkt("T052F-9", 10)
+        Value("UPDATE SKLAD_Produkty SET Priplatek1=1, Priplatek1Castka=15, Priplatek1Popis=N'T052F poplatek' WHERE ID=@ID", P)
+        Dim Session = Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo
+        Dim ID = Core.NETCore.Warehouse.Vydejka.Create(Session, Partner, Partner, Core.NETCore.Warehouse.Enums.DruhVydeje.VydejkaMaterial, 1, False, -1)
+        Assert.True(Core.NETCore.Warehouse.Vydejka.CreateItem(Session, ID, P, Karty(0), 1, 2, "", 40, 60, 60, 1, 0, False, -1, False) > 0)
+        Assert.Equal(30.0, CDbl(Value("SELECT Cena_Celkem FROM DOKLADY_Polozky WHERE ID_Prijemka=@ID AND Nazev_2=N'T052F poplatek'", ID)))
+    End Sub
+
     ''' <summary>
     ''' The editor's rate button (frmZmenaKurzuVydejka) turns a note of 2 x 150 CZK into EUR at 25,
     ''' keeping the amounts in CZK; the editor then shows 300,00 CZK and 12,00 EUR.

@@ -1404,15 +1404,14 @@ EndThisSub:
             Dim Prepare As String
             Dim dblMenaKurz As Double
             Dim Method As Boolean
-            ' The rate comes from Doklady.Vydane.Doklad.Kurz of IDDoklad, and zero is treated as
-            ' 1.
-            dblMenaKurz = Doklady.Vydane.Doklad.Kurz(IDDoklad)
+            ' The rate comes from the slip IDDoklad, and zero is treated as 1.
+            dblMenaKurz = Vydejka.Kurz(IDDoklad)
             If dblMenaKurz = 0 Then dblMenaKurz = 1
             Method = Core.Shared.Setting.SettingForMenaKurz.RateDivide
-            ' An existing line is matched by document, parent line and text. The text passes the
+            ' An existing line is matched by slip, parent line and text. The text passes the
             ' same CorrectSQLString limit of 80 as when it is written, so the lookup and the
             ' stored value agree.
-            cmdPrepare.CommandText = "SELECT ID FROM DOKLADY_Polozky WHERE ID_Doklad=" & IDDoklad & " AND ID_PolozkaZdroj=" & IDParentItem & " AND Nazev_2='" & Database.CorrectSQLString(Text, 80) & "' "
+            cmdPrepare.CommandText = "SELECT ID FROM DOKLADY_Polozky WHERE ID_Prijemka=" & IDDoklad & " AND ID_PolozkaZdroj=" & IDParentItem & " AND Nazev_2='" & Database.CorrectSQLString(Text, 80) & "' "
             PolozkaExists = Val(cmdPrepare.ExecuteScalar & "")
             If PolozkaExists < 1 Then
                 PolozkaExists = Database.NewID("DOKLADY_Polozky")
@@ -1420,7 +1419,7 @@ EndThisSub:
             Dim IDPartner As Integer
             Dim IDDPH As Integer
             Dim DPHValue As Double
-            IDPartner = Doklady.Vydane.Doklad.IDOdberatel(IDDoklad)
+            IDPartner = Vydejka.IDOdberatel(IDDoklad)
             IDDPH = -1
             DPHValue = 0
             ' The service card's default VAT rate is used unless BezDPH is set; then the ID found
@@ -1437,7 +1436,7 @@ EndThisSub:
             Prepare += "UPDATE  DOKLADY_Polozky "
             Prepare += "SET "
             Prepare += "ID_Produkt = " & (-1) & ", "
-            Prepare += "ID_Doklad = " & IDDoklad & ", "
+            Prepare += "ID_Prijemka = " & IDDoklad & ", "
             Prepare += "ID_DruhPohybu = " & 2 & ", "
             Prepare += "ID_MJednotka = " & -1 & ", "
             ' ID_ASTKarta stores the parent line's product, or -1 without one.
