@@ -50,9 +50,11 @@ FROM UZIVATELE LEFT JOIN UZIVATELE_Ucty Ucty ON Ucty.ID_Uzivatel = UZIVATELE.ID
 GO
 
 -- Global settings, one row per SET_ID (038 Setting.*, Service.VerifySetID; Core's Licencing.UI).
+-- SET_ID is a bigint: 038 SettingForSkladProdukty.UvolneniObjednavky's keys (601177, order kind,
+-- warehouse) can pass the int range, e.g. 6011771100 for warehouse 100.
 CREATE TABLE Z_SYSTEM_GLOBAL_SETTING (
     ID int IDENTITY(1,1) PRIMARY KEY,
-    SET_ID int NOT NULL,
+    SET_ID bigint NOT NULL,
     SET_VALUE nvarchar(500) NULL,
     SET_VALUE_N nvarchar(500) NULL
 )

@@ -266,7 +266,7 @@ Public Class CoreSpravaTests
             Dialogs(Sub() Click(F, "BtnNovy"), Fill("SET_ID", "990001", "SET_VALUE", "A"))
             Dim Shown = Dialogs(Sub() Click(F, "BtnNovy"), Fill("SET_ID", "990001", "SET_VALUE", "B"), Answer(DialogResult.OK))
             Assert.Contains("Nastavení 990001 již existuje.", Shown(1))
-            SelectRow(F, "SET_ID", 990001)
+            SelectRow(F, "SET_ID", 990001L)
             Dialogs(Sub() Click(F, "BtnUpravit"), Fill("SET_VALUE", "C"))
         End Using
         Assert.Equal("C", Exec("SELECT SET_VALUE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=990001"))

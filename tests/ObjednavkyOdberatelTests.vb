@@ -44,6 +44,7 @@ Public Class ObjednavkyOdberatelTests
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi LIKE N'T053-SVICKA%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE ID=@ID", IDOdberatel)
         Value("DELETE FROM DOPRAVA_CIS_SkupinyDoprav WHERE ID=@ID", IDDoprava)
+        Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=6011771100")
     End Sub
 
 #Region "Helpers"
@@ -149,6 +150,14 @@ Public Class ObjednavkyOdberatelTests
     Public Sub OBJED_ODBER_CancelledNewOrderIsDeleted()
         AddFromList(Sub(E) Find(Of Button)(E, "BtnStorno").PerformClick())
         Assert.Empty(Orders)
+    End Sub
+
+    ''' <summary>The release rule of a warehouse's stock orders (read by AddToFastRelease) is kept for warehouse 100 too.</summary>
+    <Fact>
+    Public Sub UvolneniObjednavky_KeptForWarehouse100()
+        Dim Skladova = InterfaceDefinition.Enums.DruhObjednavky.Skladova
+        Core.Shared.Setting.SettingForSkladProdukty.UvolneniObjednavky(Skladova, 100) = Core.Shared.Setting.SettingForSkladProdukty.OrderReleaseInterval.Immediate
+        Assert.Equal(Core.Shared.Setting.SettingForSkladProdukty.OrderReleaseInterval.Immediate, Core.Shared.Setting.SettingForSkladProdukty.UvolneniObjednavky(Skladova, 100))
     End Sub
 
     <Fact>

@@ -10,7 +10,7 @@ Public Class Service
     ''' <summary>
     ''' Zaregistruje globalni nastaveni
     ''' </summary>
-    Public Shared Sub VerifySetID(ByVal ID As Integer, ByVal DefaultValue As String)
+    Public Shared Sub VerifySetID(ByVal ID As Long, ByVal DefaultValue As String)
         ' Inserts only when the SET_ID row is absent, so a stored value is never overwritten and
         ' callers can run this before every UPDATE.
         Dim P As New SqlClient.SqlCommand("IF NOT EXISTS(SELECT * FROM Z_SYSTEM_GLOBAL_SETTING WHERE  SET_ID=" & ID & ") BEGIN INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID,SET_VALUE)  SELECT " & ID & ",'" & Database.CorrectSQLString(DefaultValue, 50) & "' END ", Database.Connection)

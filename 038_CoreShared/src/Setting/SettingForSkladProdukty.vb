@@ -312,10 +312,9 @@ Public Class SettingForSkladProdukty
             Return vysledek
         End Get
         Set(value As OrderReleaseInterval)
-            ' CInt must fit the same key into an Integer. With a one-digit IDTyp, an IDSklad of
-            ' 100 or more makes ten digits (6011772100), which is above 2147483647 and throws
-            ' OverflowException. The getter only puts the number into the query text.
-            VerifySetID(CInt("601177" & IDTyp & IDSklad), "0")
+            ' The key can pass the Integer range: with a one-digit IDTyp, an IDSklad of 100 or
+            ' more makes ten digits (6011772100), so it is read as a Long.
+            VerifySetID(CLng("601177" & IDTyp & IDSklad), "0")
             Dim cmScl As New SqlClient.SqlCommand("UPDATE Z_SYSTEM_GLOBAL_SETTING SET SET_VALUE='" & Trim(value) & "' where SET_ID=601177" & IDTyp & IDSklad, Connection)
             cmScl.ExecuteNonQuery()
             Close(cmScl)

@@ -26,7 +26,7 @@ Public Class frmNastaveni
     ''' <summary>Cislo nastaveni je povinne a jedinecne.</summary>
     Protected Overrides Function Ulozit(ByVal ID As Integer, ByVal h As Dictionary(Of String, Object)) As Boolean
         If h("SET_ID") IsNot DBNull.Value Then
-            h("SET_ID") = CInt(h("SET_ID"))
+            h("SET_ID") = CLng(h("SET_ID"))
             If CInt(Prikaz("SELECT count(*) FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=@p0 AND ID<>@p1", h("SET_ID"), ID)) > 0 Then
                 Ixleza.Controls.UI.MsgboxTranslated("Nastavení " & h("SET_ID") & " již existuje.", MsgBoxStyle.Exclamation, Me.Text, "")
                 Return False
