@@ -202,6 +202,25 @@ Public Class MajetekTests
         End Using
     End Sub
 
+    ''' <summary>A disposal movement's protocol picked in the protocol list (AX_DokladLikvidace) is the row left chosen there.</summary>
+    <Fact>
+    Public Sub LIKVIDACE_MAJETEK_PohybVybiraProtokolZeSeznamu()
+        Dim ID = CInt(Value("INSERT INTO MAJETEK_Likvidace (Cislo, Datum, Poznamka) VALUES (N'L039', getdate(), N'MAJ039 výběr'); SELECT SCOPE_IDENTITY()"))
+        Dim Pohyb = CInt(Value("INSERT INTO MAJETEK_Pohyby (ID_Majetek, ID_Druh, Datum, Castka) VALUES (@ID, 7, getdate(), 0); SELECT SCOPE_IDENTITY()", Stroj))
+        Using F As New FrmPohyb(Pohyb, Stroj, False)
+            F.Show()
+            Dim Vazba = Find(Of AX_DokladLikvidace)(F, "AX_DokladLikvidace1")
+            Dialogy(Sub() Klik(Find(Of Control)(Vazba, "BtnGet")),
+                    Sub(Seznam)
+                        Dim Grid = Find(Of Majetek_Likvidace)(Seznam, "Majetek_Likvidace1").Grd
+                        Grid.Selected.Rows.Clear()
+                        Grid.Rows.Cast(Of UltraGridRow).First(Function(r) CInt(r.Cells("ID").Value) = ID).Selected = True
+                        Seznam.Close()
+                    End Sub)
+            Assert.Equal(ID, Vazba.IDDoklad)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub LIKVIDACE_MAJETEK_ClenKomiseBezJmenaSeNeulozi()
         Using F As New f_Seznam_Likvidace

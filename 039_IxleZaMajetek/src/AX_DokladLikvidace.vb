@@ -229,6 +229,8 @@ Public Class AX_DokladLikvidace
         Dim frmSeznamLikvidace As New f_Seznam_Likvidace
 
         frmSeznamLikvidace.ShowDialog()
+        ' The protocol chosen is the row left selected in the list when the dialog closes.
+        If frmSeznamLikvidace.Majetek_Likvidace1.Grd.Selected.Rows.Count = 1 Then ID = CInt(frmSeznamLikvidace.Majetek_Likvidace1.Grd.Selected.Rows(0).Cells("ID").Value)
 
         If Not ID = -1 Then
             IDDoklad = ID
