@@ -234,8 +234,11 @@ Public Class StatistikyTests
     <Fact>
     Public Sub SkladovaPolozka()
         ' The stock item's statistics (008's stock card, BI.IUI.IFC.ShowUIStockItemInfo): the
-        ' supplier's card in the warehouse with its receipt's buying price.
+        ' supplier's card in the warehouse with its receipt's buying price, and its sales by month
+        ' with an issue of 7 pieces late on the last day of last month.
         Value("UPDATE SKLAD_Produkty SET ID_Dodavatel=" & Partner & " WHERE ID=" & Produkt)
+        Dim Minuly = Now.AddDays(-Now.Day).Date.AddHours(23)
+        Polozka(Insert("DOKLADY_Prijemky", "INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, ID_Sklad, ID_Dodavatel, ID_DruhVydeje) VALUES (2, '" & Format(Minuly, "yyyy-MM-dd HH:mm:ss") & "', " & Sklad & ", " & Partner & ", 1)"), 0, 7, 5, 70)
         Dim Skupina = CInt(Value("SELECT ID_Parent FROM SKLAD_Produkty WHERE ID=" & Produkt))
         Core.NETCore.BI.IUI.IFC = New IxleZa.Statistiky.PCL
         Core.NETCore.BI.IUI.IFC.ShowUIStockItemInfo(Skupina, Sklad, Partner, False)
@@ -243,5 +246,9 @@ Public Class StatistikyTests
         Dim Grid = Find(Of UltraGrid)(Find(Of Control)(f, "CtlStockItemsPriceHistory1"), "Grd")
         WaitFor(Function() Grid.Rows.Count > 0)
         Assert.Equal(5.0, CDbl(Grid.Rows(0).Cells("Cena").Value))
+        Dim Graf = Find(Of Infragistics.Win.UltraWinChart.UltraChart)(Find(Of Control)(f, "CtlStockItemMovementsHistory1"), "UC1")
+        WaitFor(Function() Graf.DataSource IsNot Nothing)
+        Dim Mesic = CType(Graf.DataSource, DataTable).Rows.Cast(Of DataRow).Single(Function(r) CStr(r("Obdobi")) = Format(Minuly, "yyyy.MM"))
+        Assert.Equal(7.0, CDbl(Mesic("MnozstviDodavatel")))
     End Sub
 End Class
