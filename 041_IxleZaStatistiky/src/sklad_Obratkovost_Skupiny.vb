@@ -148,15 +148,17 @@ Public Class sklad_Obratkovost_Skupiny
             Dim sWhere As String = ""
             ' When "Zobrazit bez pohybu" is off, a group is kept only if its sales quantity is
             ' above zero in at least one warehouse. Production quantities are not tested, and a
-            ' NULL quantity fails the test. With no warehouses no condition is added.
+            ' NULL quantity fails the test. With no warehouses no condition is added. Under a
+            ' structure filter its WHERE stands already, so the test joins it with AND.
             If Not CType(Me.UltraToolbarsManager1.Tools("ViewNoMove"), Infragistics.Win.UltraWinToolbars.StateButtonTool).Checked Then
                 For Each i As Integer In IDSkladList
                     If sWhere.Length = 0 Then
-                        sWhere &= " WHERE		Sklad" & i & ".Mnozstvi > 0 " & vbTab
+                        sWhere &= If(iLevel = Produkty.Enums.UrovenSkladu.Skupina OrElse iLevel = Produkty.Enums.UrovenSkladu.Podskupina OrElse iLevel = Produkty.Enums.UrovenSkladu.Sortiment, " AND (", " WHERE (") & "Sklad" & i & ".Mnozstvi > 0 " & vbTab
                     Else
                         sWhere &= " OR  Sklad" & i & ".Mnozstvi > 0 " & vbTab
                     End If
                 Next
+                If sWhere.Length > 0 Then sWhere &= ")"
             End If
 
             sQry &= sWhere
