@@ -79,6 +79,9 @@ Public Class PohledavkyTests
         Dim G = Application.OpenForms.OfType(Of IxleZa.Pohledavky.FrmGenerator).Single
         Find(Of Infragistics.Win.UltraWinSchedule.UltraCalendarCombo)(G, "DT_Start").Value = Now.Date.AddDays(-100)
         Find(Of Button)(G, "BtnStart").PerformClick()
+        ' The progress bar ends full, its range the count of debtors.
+        Dim Prubeh = Find(Of Infragistics.Win.UltraWinProgressBar.UltraProgressBar)(G, "UP1")
+        Assert.Equal(Prubeh.Value, Prubeh.Maximum)
         For Each ID In Partneri
             Dim Pohledavka = CInt(Value("SELECT ID FROM DOKLADY WHERE ID_TypDokladu=6 AND ID_Kontakt=@ID", ID))
             Assert.Equal(Pohledavka, CInt(Value("SELECT ID_Pohledavka FROM DOKLADY WHERE ID_TypDokladu=2 AND ID_Kontakt=@ID", ID)))

@@ -23,8 +23,13 @@ Public Class FrmGenerator
                                    "'  AND                Zbyva_Uhradit>" & 30 & _
                                    "                                      )DTBL GROUP BY       ID_Kontakt                  ", NETCore.Database.Connection)
 
+            ' A reader of a SELECT reports no records affected (-1), so the customers are counted
+            ' by the same query first.
+            Dim cmdPocet As New SqlCommand("SELECT count(*) FROM (" & cmd.CommandText & ") DTBLPOCET", NETCore.Database.Connection)
+            Dim Pocet As Integer = CInt(cmdPocet.ExecuteScalar)
+            NETCore.Database.Close(cmdPocet)
             Dim c As SqlDataReader = cmd.ExecuteReader
-            UP1.Maximum = c.RecordsAffected
+            UP1.Maximum = Pocet
             Dim i As Integer
             Do While c.Read
 
@@ -34,7 +39,7 @@ Public Class FrmGenerator
                 ' any ID below 1.
                 VytvoritBalik(CInt(Val(c.Item("ID_Kontakt") & "")))
                 UP1.Value = i
-                LblInfo.Text = "Položka " & i & " z " & c.RecordsAffected
+                LblInfo.Text = "Položka " & i & " z " & Pocet
                 ' Lets the progress bar and label repaint while this loop runs on the UI thread.
                 Application.DoEvents()
                 ' The run stops after 15 customers; any remaining customers are not packaged in
