@@ -370,12 +370,6 @@ CREATE TABLE GLOBAL_PriceAreas (
 )
 GO
 
--- Minimum and maximum stock of a stock card (SkladoveKarty.Karta).
-ALTER TABLE SKLAD_Karty ADD
-    MJ_Minimum float NULL,
-    MJ_Maximum float NULL
-GO
-
 -- What a partner is sent with issued documents (VD_) and delivery notes (DL_).
 CREATE TABLE SYSTEM_KONTAKTY_Emailing (
     ID int IDENTITY(1,1) PRIMARY KEY,

@@ -354,6 +354,26 @@ Public Class BankaTests
         End Try
     End Sub
 
+    ''' <summary>Tatra banka's SEPA XML names the account by IBAN alone: the statement takes that account's currency.</summary>
+    <Fact>
+    Public Sub BANK_VYPIS_TatraSepaMaMenuUctuSIBAN()
+        Value("UPDATE GLOBAL_BankovniUcty SET IBAN=N'SK31 1100 0000 0026 1234 5678', ID_Mena=2 WHERE ID=" & Ucet)
+        Dim Soubor = IO.Path.Combine(IO.Path.GetTempPath, "ixleza045-tatra-" & Diagnostics.Process.GetCurrentProcess.Id & ".xml")
+        Dim Souhrn = "<Sum>0.00</Sum><NbOfNtries>0</NbOfNtries>"
+        IO.File.WriteAllText(Soubor, "<Document xmlns='urn:iso:std:iso:20022:tech:xsd:camt.053.001.02'><BkToCstmrStmt><Stmt><ElctrncSeqNb>7</ElctrncSeqNb>" &
+                             "<FrToDt><FrDtTm>2015-06-01T00:00:00</FrDtTm><ToDtTm>2015-06-30T23:59:59</ToDtTm></FrToDt><Acct><Id><IBAN>SK3111000000002612345678</IBAN></Id><Nm>Firma</Nm></Acct>" &
+                             "<Bal><Tp><CdOrPrtry><Cd>OPBD</Cd></CdOrPrtry></Tp><Amt>10.00</Amt></Bal><Bal><Tp><CdOrPrtry><Cd>CLBD</Cd></CdOrPrtry></Tp><Amt>10.00</Amt></Bal>" &
+                             "<TxsSummry><TtlCdtNtries>" & Souhrn & "</TtlCdtNtries><TtlDbtNtries>" & Souhrn & "</TtlDbtNtries></TxsSummry></Stmt></BkToCstmrStmt></Document>")
+        Dim Kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+        Try
+            Assert.Equal(2, New IxleZa.Banka.Vypis(Soubor, IxleZa.Banka.e_Banky.TATRA_SEPA).Mena.ID)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Kultura
+            IO.File.Delete(Soubor)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PlatbaZVypisuUhradiDoklad()
         ' The imported payment opened as a bank document (BankovniDoklad, as MapClasses hands it

@@ -43,11 +43,12 @@ Public Class PartneriTests
         Next
         For Each t In {"DOKLADY WHERE ID_Kontakt", "SYSTEM_Kontakty_SeznamKontaktu WHERE KontaktID", "SYSTEM_Kontakty_CislaUctu WHERE KontaktID", "SYSTEM_Kontakty_Settings WHERE IDPartner", "SYSTEM_Kontakty_SettingsOrder WHERE IDPartner", "GLOBAL_Tasks WHERE LIC_IDPartner",
                        "SYSTEM_Kontakty_BonusPoints WHERE ID_Partner", "SYSTEM_Kontakty_BonusPointsUsing WHERE ID_Partner", "SYSTEM_Kontakty_CRM_Session WHERE IDKontakt", "SYSTEM_Kontakty_Indivceny WHERE ID_Kontakt", "SYSTEM_Kontakty_EDISettings WHERE IDPartner",
-                       "GLOBAL_CHL_SYSTEM_Kontakty_Slevy WHERE ID_Zakaznik"}
+                       "GLOBAL_CHL_SYSTEM_Kontakty_Slevy WHERE ID_Zakaznik", "SYSTEM_Kontakty_Slevy WHERE ID_Dodavatel"}
             Value("DELETE FROM " & t & Ours)
         Next
         Value("DELETE FROM a_Ciselnik WHERE Val_1 LIKE N'Test 046%'")
         Value("DELETE FROM SYSTEM_KONTAKTY_Slozky WHERE Nazev LIKE N'Test 046%'")
+        Value("DELETE FROM SKLAD_Karty WHERE ID_Produkt IN (SELECT ID FROM SKLAD_Produkty WHERE Kod_Zbozi='T046C')")
         Value("DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi='T046C'")
         Value("DELETE FROM SKLAD_CIS_Sortimenty WHERE Nazev LIKE N'Test 046%'; DELETE FROM SKLAD_CIS_ProduktoveSkupiny WHERE Nazev LIKE N'Test 046%'")
         Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%' OR ID_Centraly IN (SELECT ID FROM SYSTEM_Kontakty WHERE NazevFirmy LIKE N'Test 046%')")
@@ -564,6 +565,11 @@ Public Class PartneriTests
         Find(Of RadioButton)(B, "optPocitatZakladni").Checked = True
         Klik(Find(Of Control)(B, "BtnUlozit"))
         Assert.Equal({1, -1}, {CInt(Sql("SELECT BonusPointsType FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@P0", P)), CInt(Val(Sql("SELECT BonusPointsProfil FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@P0", P) & ""))})
+        ' A stored profile since deleted: the empty profile is selected and saved.
+        Sql("UPDATE SYSTEM_Kontakty_Settings SET BonusPointsProfil=(SELECT isnull(max(ID),0)+1 FROM SYSTEM_Kontakty_BonusPointsProfiles) WHERE IDPartner=@P0", P)
+        Klik(Find(Of Control)(Karta, "btnBonus"))
+        Klik(Find(Of Control)(Application.OpenForms.OfType(Of frmBonusInfo).Last, "BtnUlozit"))
+        Assert.Equal(-1, CInt(Val(Sql("SELECT BonusPointsProfil FROM SYSTEM_Kontakty_Settings WHERE IDPartner=@P0", P) & "")))
     End Sub
 
     <Fact>
@@ -751,12 +757,54 @@ Public Class PartneriTests
     Public Sub KopirovatDodavatele_PriceSettingsKeptWhenNoSupplierIsPicked()
         Dim P = NewPartner("Test 046 Dodavatel C", 1)
         Sql("UPDATE SYSTEM_Kontakty SET TvorbaCen_Podle=2 WHERE ID=@P0", P)
+        Sql("INSERT INTO SYSTEM_Kontakty_Slevy (ID_Dodavatel, Rabat_Procenta) VALUES (@P0, 5)", P)
         Using F As New FrmKopirovatDodavatele(P)
             F.Show()
             Find(Of Ixleza.Controls.IStandardCheckBox)(F, "ChkZpusobVypoctuCen").Checked = True
+            Find(Of Ixleza.Controls.IStandardCheckBox)(F, "ChkSlevyOdebratelu").Checked = True
             ErrorBoxes(Sub() Find(Of Button)(F, "BtnOK").PerformClick())
         End Using
         Assert.Equal(2, CInt(Sql("SELECT TvorbaCen_Podle FROM SYSTEM_Kontakty WHERE ID=@P0", P)))
+        Assert.Equal(1, CInt(Sql("SELECT count(*) FROM SYSTEM_Kontakty_Slevy WHERE ID_Dodavatel=@P0", P)))
+    End Sub
+
+    ''' <summary>
+    ''' Copying min/max alone (no new product cards) sets the target supplier's stock card of the
+    ''' group to the source supplier's minimum and maximum.
+    ''' </summary>
+    <Fact>
+    Public Sub KopirovatDodavatele_MinMaxCopiedToTheSuppliersCardOfTheGroup()
+        Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo = New Core.CurrentConnection.CurrentSessionInfo(1, 1)
+        Dim Zdroj = NewPartner("Test 046 Dodavatel D", 1), Cil = NewPartner("Test 046 Dodavatel E", 1)
+        Dim Skupina = CInt(Sql("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level) VALUES ('T046C', 1); SELECT SCOPE_IDENTITY()"))
+        Dim Karta = Function(Dodavatel As Integer, Min As Double, Max As Double)
+                        Dim Produkt = CInt(Sql("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent, ID_Level, ID_Dodavatel) VALUES ('T046C', @P0, 2, @P1); SELECT SCOPE_IDENTITY()", Skupina, Dodavatel))
+                        Return CInt(Sql("INSERT INTO SKLAD_Karty (ID_Produkt, ID_Sklad, Minimum_MJ, Maximum_MJ) VALUES (@P0, @P1, @P2, @P3); SELECT SCOPE_IDENTITY()", Produkt, Core.CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, Min, Max))
+                    End Function
+        Karta(Zdroj, 2, 9)
+        Dim CilKarta = Karta(Cil, 0, 0)
+        Using F As New FrmKopirovatDodavatele(Cil)
+            F.Show()
+            Find(Of ctlPartner)(F, "AX_Zakaznik1").IDKontakt = Zdroj
+            Find(Of Ixleza.Controls.IStandardCheckBox)(F, "ChkMinMax").Checked = True
+            ErrorBoxes(Sub() Find(Of Button)(F, "BtnOK").PerformClick())
+        End Using
+        Assert.Equal({2.0, 9.0}, {CDbl(Sql("SELECT Minimum_MJ FROM SKLAD_Karty WHERE ID=@P0", CilKarta)), CDbl(Sql("SELECT Maximum_MJ FROM SKLAD_Karty WHERE ID=@P0", CilKarta))})
+    End Sub
+
+    ''' <summary>The discount tree starts on its top row (all groups), which listeners hear of as no group.</summary>
+    <Fact>
+    Public Sub KontaktySlevy_TopRowIsReportedAsNoGroup()
+        Dim P = NewPartner("Test 046 Slevy strom")
+        Using F As New Form, C As New Synaptic_Kontakty_Slevy
+            F.Controls.Add(C)
+            F.Show()
+            Dim Typy As New List(Of Synaptic_Kontakty_Slevy.SelectedItemType)
+            AddHandler C.event_OnIDChange, Sub(ID, Typ) Typy.Add(Typ)
+            C.Nacist(P, -1, 1, -1)
+            Assert.Equal(-1, CInt(Find(Of UltraGrid)(C, "Grd").Selected.Rows(0).Cells("ID").Value))
+            Assert.Empty(Typy)
+        End Using
     End Sub
 
     <Fact>

@@ -426,7 +426,8 @@ Partial Public Class BankParser
             Vypis.ZustatekKonec = Replace(objDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:Bal[x:Tp/x:CdOrPrtry/x:Cd='CLBD']/x:Amt", nsmgr).InnerText, ".", ",")
             Vypis.ZustatekPocatek = Replace(objDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:Bal[x:Tp/x:CdOrPrtry/x:Cd='OPBD' or x:Tp/x:CdOrPrtry/x:Cd='PRCD']/x:Amt", nsmgr).InnerText, ".", ",")
 
-            Vypis.Mena = Currency.Currency(InterniUcty.IDMena(Vypis.UcetCislo))
+            ' The statement names its account only by IBAN, which IDMena matches as well.
+            Vypis.Mena = Currency.Currency(InterniUcty.IDMena(Vypis.IBAN))
             ' Item counts come from the statement summary, not from counting the entries.
             Vypis.iObratDebetPocetPolozek = CInt(objDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:TxsSummry/x:TtlDbtNtries/x:NbOfNtries", nsmgr).InnerText)
             Vypis.iObratKreditPocetPolozek = CInt(objDoc.SelectSingleNode("/x:Document/x:BkToCstmrStmt/x:Stmt/x:TxsSummry/x:TtlCdtNtries/x:NbOfNtries", nsmgr).InnerText)

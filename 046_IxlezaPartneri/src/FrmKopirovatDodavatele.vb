@@ -8,7 +8,8 @@ Imports Core.NETCore.UI
 Imports Core.NETCore.WinApp
 ''' <summary>
 ''' Dialog that copies the chosen supplier's settings (AX_Zakaznik1.IDKontakt) onto the supplier
-''' given to the constructor (Me.ID). Each part runs only when its checkbox is ticked.
+''' given to the constructor (Me.ID). Each part runs only when its checkbox is ticked and a source
+''' is picked.
 ''' </summary>
 Public Class FrmKopirovatDodavatele
     Inherits IForm
@@ -256,13 +257,13 @@ Public Class FrmKopirovatDodavatele
                 If ChkZpusobVypoctuCen.Checked AndAlso AX_Zakaznik1.IDKontakt > 0 Then
                     Copy_NastaveniCen()
                 End If
-                If ChkMinicross.Checked Then
+                If ChkMinicross.Checked AndAlso AX_Zakaznik1.IDKontakt > 0 Then
                     Copy_Minicross()
                 End If
-                If ChkSlevyOdebratelu.Checked Then
+                If ChkSlevyOdebratelu.Checked AndAlso AX_Zakaznik1.IDKontakt > 0 Then
                     Copy_Slevy()
                 End If
-                If ChkProdKarty.Checked Then
+                If ChkMinMax.Checked AndAlso AX_Zakaznik1.IDKontakt > 0 Then
                     Copy_MinMax()
                 End If
                 Application.DoEvents()

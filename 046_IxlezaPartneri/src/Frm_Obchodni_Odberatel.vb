@@ -41,8 +41,10 @@ Public Class Frm_Obchodni_Odberatel
 
         Try
             ' The branch lists must be filled before Nacist2, which selects the saved branch by
-            ' matching item DataValue.
+            ' matching item DataValue. The carrier lists are filled before the day checkboxes,
+            ' whose change handler resets each unchecked day's carrier to index 0.
             Nacist_Provozovny_Doprava(iIDPartner)
+            Nacist_Dopravy(-1)
 
             Dim SQL_Sloupce As String = ""
             Dim SQL_Query As String = ""

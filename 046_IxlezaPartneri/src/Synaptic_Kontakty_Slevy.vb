@@ -554,13 +554,13 @@ Public Class Synaptic_Kontakty_Slevy
 				UltraToolbarsManager1.Tools("Delete").SharedProps.Enabled = False
 			End If
 			' With no selection, Rows(0) throws and the empty Catch ends the method, so no event
-			' is raised. Band 3 raises no event.
+			' is raised. Band 0, the top row, raises no event.
 			Select Case Grd.Selected.Rows(0).Band.Index
-				Case 0
-					RaiseEvent event_OnIDChange(Grd.Selected.Rows(0).Cells("ID").Value, SelectedItemType.t_ProduktovaSkupina)
 				Case 1
-					RaiseEvent event_OnIDChange(Grd.Selected.Rows(0).Cells("ID").Value, SelectedItemType.t_ProduktovaPodskupina)
+					RaiseEvent event_OnIDChange(Grd.Selected.Rows(0).Cells("ID").Value, SelectedItemType.t_ProduktovaSkupina)
 				Case 2
+					RaiseEvent event_OnIDChange(Grd.Selected.Rows(0).Cells("ID").Value, SelectedItemType.t_ProduktovaPodskupina)
+				Case 3
 					RaiseEvent event_OnIDChange(Grd.Selected.Rows(0).Cells("ID").Value, SelectedItemType.t_Sortiment)
 			End Select
 

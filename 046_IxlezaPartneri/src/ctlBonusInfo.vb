@@ -77,8 +77,8 @@ Public Class ctlBonusInfo
         ElseIf optPocitatProfil.Checked Then
             Partner.BonusPointsType(iIDPartner) = Partner.BunusPointsTypes.Profil
         End If
-        ' Always written, even when profiles are off. The combo needs a selected item, or this
-        ' line throws.
+        ' Always written, even when profiles are off. LoadList_Profiles always selects an item,
+        ' the empty one (-1) when the stored profile has been deleted.
         Partner.BonusPointsProfil(iIDPartner) = CInt(Me.cboProfilBonusBodu.SelectedItem.DataValue)
     End Sub
     ''' <summary>

@@ -6,7 +6,10 @@ Namespace NETCore.BonusSystem
 ''' </summary>
 Public Class BonusPoints
 
-    ''' <summary>Naplni Cbo prazdnou polozkou -1 (bez profilu) a profily bonusovych bodu a vybere IDSelected.</summary>
+    ''' <summary>
+    ''' Naplni Cbo prazdnou polozkou -1 (bez profilu) a profily bonusovych bodu a vybere IDSelected;
+    ''' neni-li takovy profil (byl smazan), vybere prazdnou polozku.
+    ''' </summary>
     Public Shared Sub LoadList_Profiles(ByVal Cbo As Infragistics.Win.UltraWinEditors.UltraComboEditor, ByVal IDSelected As Integer)
         Cbo.Items.Clear()
         Cbo.Items.Add(-1, "")
@@ -21,6 +24,7 @@ Public Class BonusPoints
             Database.Close(rd, cm)
         End Try
         Cbo.Value = IDSelected
+        If Cbo.SelectedIndex < 0 Then Cbo.SelectedIndex = 0
     End Sub
 
     ''' <summary>Doklad, ke kteremu patri cerpani ID; -1, kdyz zadny.</summary>

@@ -8,19 +8,19 @@ Public Class Karta
 
     Public Shared Property MinimumMJ(ByVal IDKarta As Integer) As Double
         Get
-            Return Stav(IDKarta, "MJ_Minimum")
+            Return Stav(IDKarta, "Minimum_MJ")
         End Get
         Set(ByVal Value As Double)
-            Nastavit(IDKarta, "MJ_Minimum", Value)
+            Nastavit(IDKarta, "Minimum_MJ", Value)
         End Set
     End Property
 
     Public Shared Property MaximumMJ(ByVal IDKarta As Integer) As Double
         Get
-            Return Stav(IDKarta, "MJ_Maximum")
+            Return Stav(IDKarta, "Maximum_MJ")
         End Get
         Set(ByVal Value As Double)
-            Nastavit(IDKarta, "MJ_Maximum", Value)
+            Nastavit(IDKarta, "Maximum_MJ", Value)
         End Set
     End Property
 
