@@ -276,6 +276,34 @@ Public Class ProjectTests
     End Sub
 
     <Fact>
+    Public Sub TasksList_ATaskPickedOnTheByUserTabOpensAtItsOwnOccurrence()
+        ' A repeated task of the user's team, with an occurrence due and one to come, and a plain one.
+        Dim Task = CInt(Value("INSERT INTO PROJECT_Items (IDPartner, IDProject, IDSupervisor, TaskName, TaskFinished, Recurrence) VALUES (@ID, -1, 1, N'Měsíční uzávěrka', 0, 1); SELECT SCOPE_IDENTITY()", Partner))
+        Dim Plain = CInt(Value("INSERT INTO PROJECT_Items (IDPartner, IDProject, IDSupervisor, TaskName, TaskFinished) VALUES (@ID, -1, 1, N'Objednat toner', 0); SELECT SCOPE_IDENTITY()", Partner))
+        Value("INSERT INTO PROJECT_Items_Team (IDTaskItem, IDUser) VALUES (@ID, 1), (" & Plain & ", 1)", Task)
+        Value("INSERT INTO PROJECT_Items_Recurrence (IDProject, IDProjectItem, RecurDate) VALUES (-1, @ID, dateadd(day, -7, getdate())), (-1, @ID, dateadd(day, 7, getdate()))", Task)
+        Using F = Open(Of frmTasksList)()
+            ' The plain task picked on the 'Attached' tab first.
+            Dim Tabs = Find(Of Ixleza.Controls.ITab)(F, "tbItems")
+            Tabs.SelectedTab = Tabs.Tabs("Attached")
+            Dim Attached = Find(Of Core.IxleZaGrid)(Find(Of ctlTaskList)(F, "CtlTaskList3"), "IxleZaGrid1")
+            Attached.Selected.Rows.Clear()
+            Attached.Rows.Single(Function(r) CInt(r.Cells("ID").Value) = Plain).Selected = True
+            Application.DoEvents()
+            Tabs.SelectedTab = Tabs.Tabs("Preview")
+            Dim Grid = Find(Of Core.IxleZaGrid)(Find(Of ctlTaskListByUser)(F, "CtlTaskListByUser1"), "IxleZaGrid1")
+            Grid.Rows.Single(Function(r) CInt(r.Cells("IDUser").Value) = Admin).ChildBands(0).Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Single(Function(r) CInt(r.Cells("ID").Value) = Task).Selected = True
+            Application.DoEvents()
+            ' The preview's edit button opens the task at the occurrence due, the first of two.
+            Click(Find(Of Control)(Find(Of ctlTaskPreview)(F, "CtlTaskPreview1"), "IFormButtonSilver2"))
+            Using Editor = OpenDialog(Of AddItem)()
+                Assert.Equal("Platí pouze pro toto opakování (1 z 2)", Find(Of Control)(Editor, "lblRecurrenceInfo").Text)
+            End Using
+            Assert.Empty(Shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Calendar_APartnerPickedForAnEventIsSaved()
         Dim Ev = CInt(Value("INSERT INTO PROJECT_Events (IDProject, IDUserAssigned, EventName, DateStart, DateFinish) VALUES (-1, @ID, N'Schůzka', dateadd(hour, 10, convert(date, getdate())), dateadd(minute, 630, convert(date, getdate()))); SELECT SCOPE_IDENTITY()", Admin))
         Using F = Open(Of frmCalendar)()

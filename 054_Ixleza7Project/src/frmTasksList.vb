@@ -112,7 +112,7 @@ Public Class frmTasksList
                 Case "Attached"
                     CtlTaskPreview1.Init(CtlTaskList3.SelectedID, CtlTaskList3.SelectedIDRecurrence)
                 Case "Preview"
-                    CtlTaskPreview1.Init(CtlTaskListByUser1.SelectedID, CtlTaskList3.SelectedIDRecurrence)
+                    CtlTaskPreview1.Init(CtlTaskListByUser1.SelectedID, CtlTaskListByUser1.SelectedIDRecurrence)
                 Case Else
                     CtlTaskPreview1.Init(-1, -1)
             End Select
