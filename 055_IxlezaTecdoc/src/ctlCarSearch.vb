@@ -257,7 +257,9 @@ SearchStart:
             Dim arrSplit As Array = Split(CStr(e.Result), " ")
 
 
-            For Each Row As UltraGridRow In Grd.Rows
+            ' The grid belongs to the UI thread: the rows are taken, read and hidden there through
+            ' Invoke, while this loop and its restarts run on the worker.
+            For Each Row As UltraGridRow In CType(Me.Invoke(New Func(Of Object)(Function() Grd.Rows.Cast(Of UltraGridRow).ToArray)), UltraGridRow())
                 i = i + 1
                 ' The counter starts at 1 and is raised before use, so ProgressChanged subtracts 1
                 ' to show the number of rows handled.
@@ -275,9 +277,12 @@ SearchStart:
                         ' Each word in the search must occur somewhere in this line, ignoring
                         ' case. Power is also appended without spaces, so "110PS" or "81KW" match;
                         ' for EngPS 110 and EngKw 81 the tail reads "110 81110PS 81KW".
-                        Dim strProductLine As String = Trim(If(Row.Cells("Manu").Value, "")) & " " & Trim(If(Row.Cells("EngLit").Value, "")) & " " & Trim(If(Row.Cells("Model").Value, "")) & " " & Trim(If(Row.Cells("ModelFrom").Value, "")) & " " & Trim(If(Row.Cells("ModelTo").Value, "")) & " " & Trim(If(Row.Cells("EngMCode").Value, "")) & " " & Trim(If(Row.Cells("EngPS").Value, "")) & " " & Trim(If(Row.Cells("EngKw").Value, "")) & Trim(If(Row.Cells("EngPS").Value, "")) & "PS " & Trim(If(Row.Cells("EngKw").Value, "")) & "KW " & Trim(If(Row.Cells("Eng").Value, "")) & ""
-                        Dim ModelFrom As Integer = Val(Row.Cells("ModelFromNum").Value)
-                        Dim ModelTo As Integer = Val(Row.Cells("ModelToNum").Value)
+                        Dim strProductLine As String = "", ModelFrom, ModelTo As Integer
+                        Me.Invoke(New MethodInvoker(Sub()
+                                                        strProductLine = Trim(If(Row.Cells("Manu").Value, "")) & " " & Trim(If(Row.Cells("EngLit").Value, "")) & " " & Trim(If(Row.Cells("Model").Value, "")) & " " & Trim(If(Row.Cells("ModelFrom").Value, "")) & " " & Trim(If(Row.Cells("ModelTo").Value, "")) & " " & Trim(If(Row.Cells("EngMCode").Value, "")) & " " & Trim(If(Row.Cells("EngPS").Value, "")) & " " & Trim(If(Row.Cells("EngKw").Value, "")) & Trim(If(Row.Cells("EngPS").Value, "")) & "PS " & Trim(If(Row.Cells("EngKw").Value, "")) & "KW " & Trim(If(Row.Cells("Eng").Value, "")) & ""
+                                                        ModelFrom = Val(Row.Cells("ModelFromNum").Value)
+                                                        ModelTo = Val(Row.Cells("ModelToNum").Value)
+                                                    End Sub))
                         ' With no end of production, the range runs to December of the current
                         ' year (yyyy12).
                         If ModelTo < 1 Then
@@ -298,11 +303,11 @@ SearchStart:
                                 GoTo SearchStart
                             End If
                         Next
-                        Row.Hidden = flagHideRowByModifikatory
+                        Me.Invoke(New MethodInvoker(Sub() Row.Hidden = flagHideRowByModifikatory))
                         flagHideRowByModifikatory = False
                     Else
                         ' An empty search shows every row.
-                        Row.Hidden = False
+                        Me.Invoke(New MethodInvoker(Sub() Row.Hidden = False))
                     End If
                 Catch
 
