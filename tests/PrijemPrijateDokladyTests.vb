@@ -242,6 +242,35 @@ Public Class PrijemPrijateDokladyTests
     End Sub
 
     ''' <summary>
+    ''' A liability outside the system (Je_MimoIS) opens in ZavazekMimoIS (inside the main window, the
+    ''' user's setting): OK with the accounting year cleared fails the save, and the window stays open
+    ''' with the edits; with the year filled in again OK saves them and closes it.
+    ''' </summary>
+    <Fact>
+    Public Sub ZavazekMimoIS_AFailedSaveKeepsTheWindowOpen()
+        Dim ID = CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, Datum_Splatnost, Datum_ZdanPlneni, ID_Kontakt, ID_TypDokladu, ID_DruhDokladu, Je_MimoIS, ID_Mena, ID_Mena_Cizi, ID_Stredisko, UCT_Mesic, UCT_Rok) VALUES ('ZMI-009', getdate(), getdate(), getdate(), @ID, 1, 1, 1, " & Core.NETCore.WorldRegions.Currency.Currency.ID & ", " & Core.NETCore.WorldRegions.Currency.Currency.ID & ", 1, 1, 2026); SELECT SCOPE_IDENTITY()", IDDodavatel))
+        Core.Settings.User.WelcomePage.OtevritFormularUvnitrHlavnihoOkna(1)
+        Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='1' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        Try
+            Core.NETCore.Doklady.Prijate.Doklad.GetNew.Open(ID)
+            Using Editor = Application.OpenForms.OfType(Of ZavazekMimoIS).Last
+                Find(Of Ixleza.Controls.ITextEditor)(Editor, "TxtCisloDokladu").Text = "ZMI-009-B"
+                Dim Rok = Find(Of Ixleza.Controls.INumericEditor)(Editor, "nm_Rok")
+                Rok.Text = ""
+                Klik(Find(Of Control)(Editor, "BtnOK"))
+                Assert.False(Editor.IsDisposed)
+                Assert.Equal("ZMI-009", Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", ID).ToString)
+                Rok.Value = 2026
+                Klik(Find(Of Control)(Editor, "BtnOK"))
+                Assert.True(Editor.IsDisposed)
+            End Using
+            Assert.Equal("ZMI-009-B", Value("SELECT Cislo_Dokladu FROM DOKLADY WHERE ID=@ID", ID).ToString)
+        Finally
+            Value("UPDATE GLOBAL_Setting_User SET SET_VALUE='0' WHERE SET_ID=30000010 AND SET_IDUser=1")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The new-document wizard (AddDokladWizard) confirmed for a delivery note whose VAT date was
     ''' left empty: the note is made with the issue date as its VAT date and opens.
     ''' </summary>

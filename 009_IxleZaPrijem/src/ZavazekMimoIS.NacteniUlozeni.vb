@@ -16,6 +16,8 @@ Imports Core.NETCore.Payments.UI
 Partial Public Class ZavazekMimoIS
     Inherits Ixleza.Controls.IForm
 
+    Private bUlozitSelhalo As Boolean = False
+
     '------------------------------------------------
     ' NACTENI DOKLADU 
     '------------------------------------------------
@@ -151,6 +153,7 @@ Partial Public Class ZavazekMimoIS
     ' ULOZENI DOKLADU DO TABULKY
     '------------------------------------------------
     Private Sub Ulozit()
+        bUlozitSelhalo = False
         Application.DoEvents()
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         MainForm.GetNew.SetCursor(Cursors.WaitCursor)
@@ -211,6 +214,8 @@ Partial Public Class ZavazekMimoIS
             'Import informaci u dodavatele
             Doklady.Prijate.Doklad.ImportInfoDodavatel(CurrentConnection.mdCurrent.GetCurrentSessionInfo, iID, AX_Zakaznik1.IDKontakt, Core.NETCore.Partneri.Partner.Currency(AX_Zakaznik1.IDKontakt).ID)
         Catch ex As Exception
+            ' Errors are reported and not rethrown; bUlozitSelhalo keeps the form open.
+            bUlozitSelhalo = True
             HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         Finally
             Database.Close(cm)
@@ -241,6 +246,7 @@ Partial Public Class ZavazekMimoIS
             cmSaveCeny.ExecuteNonQuery()
             Database.Close(cmSaveCeny)
         Catch ex As Exception
+            bUlozitSelhalo = True
             HandleErr(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
@@ -374,7 +380,7 @@ Partial Public Class ZavazekMimoIS
     End Function
 
     ''' <summary>
-    ''' Saving happens only here, on a close with DialogResult OK. A failed validation sets
+    ''' Saving happens only here, on a close with DialogResult OK. A failed validation or save sets
     ''' e.Cancel, so the form stays open with the user's edits; Storno and a failed load close with
     ''' Cancel and skip saving entirely.
     ''' </summary>
@@ -383,6 +389,7 @@ Partial Public Class ZavazekMimoIS
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             If ValidateForm() Then
                 Ulozit()
+                If bUlozitSelhalo Then e.Cancel = True
             Else
                 e.Cancel = True
             End If

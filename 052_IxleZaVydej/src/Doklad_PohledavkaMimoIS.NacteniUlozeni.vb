@@ -106,6 +106,7 @@ Partial Public Class Doklad_PohledavkaMimoIS
             c.ExecuteNonQuery()
             Core.NETCore.Database.Close(c)
         Catch ex As Exception
+            bUlozitSelhalo = True
             Core.NETCore.UI.ErrorHandler.HandleErr(ex, Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
