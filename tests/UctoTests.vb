@@ -698,6 +698,13 @@ Public Class UctoTests
                 Rucni.Value = 1234.56D
                 Find(Of Ixleza.Controls.IStandardButton)(F, "IStandardButton2").PerformClick()
                 Assert.Equal(1234.56D, CDec(Rucni.Value))
+                ' The XML export (of a statement with the company's DIC) says it is done only when the
+                ' file is written: not into a missing folder.
+                Value("UPDATE UCTO_Kontrolni_Hlaseni SET DIC='CZ12345678' WHERE ID=@ID", Hlaseni)
+                Dim Soubor = IO.Path.GetTempFileName
+                Assert.Contains("Export do XML souboru hotov", ErrorBoxes(Sub() F.ctlHlavniExport_EventHandler(Soubor)))
+                Assert.DoesNotContain("Export do XML souboru hotov", ErrorBoxes(Sub() F.ctlHlavniExport_EventHandler(Soubor & ".chybi/KH.xml")))
+                IO.File.Delete(Soubor)
             End Using
             Assert.Equal(Now.Month, CInt(Value("SELECT Mesic FROM UCTO_Kontrolni_Hlaseni WHERE ID=@ID", Hlaseni)))
             Assert.Equal("4", Value("SELECT convert(varchar(10), ID_Sekce) FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Kontrolni_Hlaseni=" & Hlaseni & " AND ID_Dokladu=@ID", Doklady(0)))

@@ -5,8 +5,9 @@ Partial Public Class frmKontrolniHlaseni
     ''' <summary>
     ''' Builds the DPHKH1 XML for the statement IDKh and writes it to File, which is a name template
     ''' rather than a final path. All rows are read into lists first and the document is assembled
-    ''' afterwards. Returns False only when a DIC is shorter than two characters. It then shows a
-    ''' message and neither saves the file nor runs the UPDATE.
+    ''' afterwards. Returns False when a DIC is shorter than two characters (with a message; then
+    ''' neither the file is saved nor the UPDATE run) and when any other step fails (the error is
+    ''' reported).
     ''' </summary>
     Public Function ExportToXML(ByVal File As String) As Boolean
         Dim rEx As SqlClient.SqlDataReader = Nothing
@@ -780,6 +781,8 @@ Partial Public Class frmKontrolniHlaseni
             MsgBox("U nektereho z dokladu neni uveden DIC")
             Return False
         Catch ex2 As Exception
+            Core.NETCore.UI.ErrorHandler.HandleErr(ex2, System.Reflection.MethodBase.GetCurrentMethod)
+            Return False
         Finally
             If rEx IsNot Nothing AndAlso Not rEx.IsClosed Then rEx.Close()
         End Try
