@@ -140,6 +140,26 @@ Public Class FakturyTests
     End Sub
 
     ''' <summary>
+    ''' An advance item of a EUR invoice, stored at rate 25 (100 EUR), opened in its dialog
+    ''' (Add_Polozka_Zaloha, as the item list's Edit opens it with the invoice's rate, here 26) and
+    ''' confirmed unchanged: it keeps its rate and its CZK price.
+    ''' </summary>
+    <Fact>
+    Public Sub Polozka_AdvanceItemKeepsItsStoredRate()
+        Dim ID = Faktura()
+        Dim IDPolozka = Core.NETCore.Database.NewID("DOKLADY_Polozky")
+        Value("UPDATE DOKLADY_Polozky SET ID_Typ=21, ID_Doklad=" & ID & ", ID_DruhPohybu=1, Nazev_2=N'Záloha', Kurz=25, Mnozstvi_Vydej=1, ID_MJednotka=3, ID_DPH=1, DPHSazba=21, " &
+              "Cena_MJ=2500, Cena_MJ_Cizi=100, Cena_Celkem_Cizi=100, Cena_MJ_PoSleve_Cizi=100, Cena_Celkem_PoSleve_Cizi=100 WHERE ID=@ID", IDPolozka)
+        Using Frm As New IxleZa.Vydej.Add_Polozka_Zaloha(IDPolozka, ID, 1, 2, Partner, 26, False, False, "")
+            Frm.Show()
+            Application.DoEvents()
+            Find(Of Button)(Frm, "BtnOK").PerformClick()
+            Application.DoEvents()
+        End Using
+        Assert.Equal({25.0, 2500.0}, {CDbl(Value("SELECT Kurz FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka)), CDbl(Value("SELECT Cena_MJ FROM DOKLADY_Polozky WHERE ID=@ID", IDPolozka))})
+    End Sub
+
+    ''' <summary>
     ''' Storno of an invoice of one taxed item (2 x 150 at the 21 % rate of the product's group, 300 + 63):
     ''' the invoice is cancelled, its amounts in both currencies, amount to pay and VAT row come out 0,
     ''' and the item stays as it was in the removed-items list.

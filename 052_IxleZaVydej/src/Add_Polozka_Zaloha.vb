@@ -100,10 +100,10 @@ Public Class Add_Polozka_Zaloha
                     ' Appending "" turns a DBNull column into an empty string before Trim.
                     .TxtPolozka.Text = Trim(dr("Nazev_2") & "")
 
-                    ' The price control gets the rate passed to the constructor. iKurz takes the
-                    ' stored rate only on the next line.
-                    Me.CtlCeny1.Nacist(iID, True, iIDMena, iIDMenaCizi, iKurz, Me.AddNewMode, Setting.SettingForMenaKurz.RateDivide, iIDKontakt, iIDKontakt, -1, Enums.TypPolozky.Zaloha)
+                    ' The stored rate replaces the one passed to the constructor before the price
+                    ' control is loaded with it.
                     iKurz = NETCore.Database.cSysnum(dr("Kurz") & "")
+                    Me.CtlCeny1.Nacist(iID, True, iIDMena, iIDMenaCizi, iKurz, Me.AddNewMode, Setting.SettingForMenaKurz.RateDivide, iIDKontakt, iIDKontakt, -1, Enums.TypPolozky.Zaloha)
                     .TxtPoznamka.Text = Trim(dr("Poznamka") & "")
 
                 End With
