@@ -90,7 +90,7 @@ Partial Public Class FrmFakturace
     End Sub
     Private Function Test_JeVydejkaNaDokladu(ByVal ID_Vydejka As Integer) As Boolean
         Dim cmd As SqlClient.SqlCommand
-        cmd = New SqlClient.SqlCommand("SELECT * from DOKLADY_Prijemky where ID=@ID", Core.NETCore.Database.Connection)
+        cmd = New SqlClient.SqlCommand("SELECT ID_Doklad from DOKLADY_Prijemky where ID=@ID", Core.NETCore.Database.Connection)
         cmd.Parameters.AddWithValue("@ID", ID_Vydejka)
         ' ExecuteScalar gives Nothing when no row matches. Appending "" turns that into an empty
         ' string, so Val yields 0 and the result is False.
