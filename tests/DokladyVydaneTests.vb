@@ -267,6 +267,12 @@ Public Class DokladyVydaneTests
                 Najit(F, c)
                 Nastroj(F, "CreatePenaltyInvoice")
             Next
+            ' With no row selected the tool is off again.
+            Dim Ctl = Find(Of IxleZa.Vydej.ctlDoklady)(F, "Vydej_Seznam_Doklady1")
+            Dim Bar = DirectCast(Ctl.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+            Find(Of Core.IxleZaGrid)(F, "Grd").Selected.Rows.Clear()
+            Application.DoEvents()
+            Assert.False(Bar.Tools("CreatePenaltyInvoice").SharedProps.Enabled)
         End Using
         Assert.Single(Editor)
         Assert.Equal(1.25, CDbl(Value("SELECT Castka FROM DOKLADY WHERE ID_OriginDocument=@ID AND ID_DruhDokladu=1", Po)))

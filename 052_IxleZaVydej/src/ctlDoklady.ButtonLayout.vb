@@ -136,6 +136,7 @@ Partial Public Class ctlDoklady
                 Me.UltraToolbarsManager1.Tools("Storno").SharedProps.Enabled = True
             Else
                 Me.UltraToolbarsManager1.Tools("ProcadXML").SharedProps.Enabled = False
+                Me.UltraToolbarsManager1.Tools("CreatePenaltyInvoice").SharedProps.Enabled = False
                 Me.UltraToolbarsManager1.Tools("FiskalModule").SharedProps.Enabled = False
                 Me.UltraToolbarsManager1.Tools("Edit").SharedProps.Enabled = False
                 Me.UltraToolbarsManager1.Tools("Delete").SharedProps.Enabled = False
