@@ -195,4 +195,34 @@ Public Class ObjednavkyRealizaceTests
             Value("DELETE FROM OBJEDNAVKY_Polozky_TransportPrepare WHERE IDPolozkaRelease IN (" & A & ", " & B & "); DELETE FROM OBJEDNAVKY_Polozky_Release WHERE ID IN (" & A & ", " & B & ")")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub OBJEDNAVKY_REALIZACE_CommitBySupplierRecordsTheUser()
+        ' The product's supplier is the test partner; a release of 5 with 3 prepared, committed on the first tab.
+        Value("UPDATE SKLAD_Produkty SET ID_Dodavatel=@ID WHERE Kod_Zbozi=N'T053G-OLEJ'", IDOdberatel)
+        Dim A = CInt(Value("INSERT INTO OBJEDNAVKY_Polozky_Release (IDPolozka, IDSklad, Mnozstvi) SELECT ID, " & S.IDSklad & ", Mnozstvi FROM OBJEDNAVKY_Polozky WHERE ID_Objednavka=@ID; SELECT SCOPE_IDENTITY()", CustomerOrder(5)))
+        Value("INSERT INTO OBJEDNAVKY_Polozky_TransportPrepare (IDPolozkaObjednavky, IDPolozkaRelease, Mnozstvi) SELECT IDPolozka, ID, 3 FROM OBJEDNAVKY_Polozky_Release WHERE ID=@ID", A)
+        Try
+            Using F As New frmCommitRelease
+                F.Show()
+                Dim Tabs = Find(Of Ixleza.Controls.ITabControl)(F, "ITabControl1")
+                Tabs.Tabs("ByCustomer").Selected = True
+                Tabs.Tabs("BySupplier").Selected = True
+                Dim C = Find(Of ctlCommitReleaseBySupplier)(F, "CtlCommitReleaseBySupplier1")
+                Dim Grid = Find(Of UltraGrid)(C, "Grd")
+                Dim Till = Now.AddSeconds(15)
+                Do Until Grid.Rows.Cast(Of UltraGridRow).Any(Function(r) Val(r.Cells("ID").Value & "") = IDOdberatel) OrElse Now > Till
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                Loop
+                Grid.Rows.Cast(Of UltraGridRow).Single(Function(r) Val(r.Cells("ID").Value & "") = IDOdberatel).Selected = True
+                Dim Bar = DirectCast(C.GetType.GetProperty("IToolbar1", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(C), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
+                GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {Bar.Tools("Commit")})
+            End Using
+            ' The logged-in user (ID 1) commits the release and its transport preparation.
+            Assert.Equal("3 1 1", CStr(Value("SELECT concat(R.Mnozstvi, ' ', R.IDUserCommit, ' ', T.IDUserCommited) FROM OBJEDNAVKY_Polozky_Release R JOIN OBJEDNAVKY_Polozky_TransportPrepare T ON T.IDPolozkaRelease=R.ID WHERE R.ID=@ID", A)))
+        Finally
+            Value("DELETE FROM OBJEDNAVKY_Polozky_TransportPrepare WHERE IDPolozkaRelease=@ID; DELETE FROM OBJEDNAVKY_Polozky_Release WHERE ID=@ID", A)
+        End Try
+    End Sub
 End Class

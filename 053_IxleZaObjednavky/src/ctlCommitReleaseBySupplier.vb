@@ -171,7 +171,7 @@ Public Class ctlCommitReleaseBySupplier
             com.CommandText &= " " & _
               vbCrLf & " UPDATE       OBJEDNAVKY_Polozky_TransportPrepare " & _
               vbCrLf & " SET          DateCommited = GETDATE(), " & _
-              vbCrLf & "              IDUserCommited = 44 " & _
+              vbCrLf & "              IDUserCommited = " & mdCurrent.GetCurrentSessionInfo.IDUser & " " & _
               vbCrLf & " WHERE        IDPolozkaRelease IN  " & _
               vbCrLf & "              ( " & _
               vbCrLf & "              SELECT      rel.IDRelease " & _
@@ -203,7 +203,7 @@ Public Class ctlCommitReleaseBySupplier
             com.CommandText &= " " & _
               vbCrLf & " UPDATE       OBJEDNAVKY_Polozky_Release " & _
               vbCrLf & " SET          DATECOMMITED = GETDATE(), " & _
-              vbCrLf & "              IDUSERCOMMIT = 44 " & _
+              vbCrLf & "              IDUSERCOMMIT = " & mdCurrent.GetCurrentSessionInfo.IDUser & " " & _
               vbCrLf & " WHERE        ID IN " & _
               vbCrLf & "              ( " & _
               vbCrLf & "              SELECT      rel.IDRelease " & _
