@@ -333,6 +333,25 @@ Public Class ObjednavkyTests
         End Using
     End Sub
 
+    ''' <summary>The list's sub-product filter (IDPodprodukt) shows the items of that product only.</summary>
+    <Fact>
+    Public Sub OBJED_ODBER_SubProductFilterShowsItsItemsOnly()
+        Dim ID = CustomerOrder(10)
+        Using L As New frmList_ObjednavkyPrijate
+            L.Show()
+            Application.DoEvents()
+            Dim C = Find(Of ctlObjednavky)(L, "CtlObjednavkyOdberatele21")
+            Dim Grid = Find(Of UltraGrid)(C, "IxleZaGrid1")
+            Assert.Single(RowsOf(Grid, "ID_Objednavka", ID, 1))
+            C.IDPodprodukt = IDSkupina
+            C.Nacist()
+            Assert.Empty(RowsOf(Grid, "ID_Objednavka", ID, 0))
+            C.IDPodprodukt = IDProdukt
+            C.Nacist()
+            Assert.Single(RowsOf(Grid, "ID_Objednavka", ID, 1))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub OBJED_ODBER_SetCanceledCancelsWhatIsNotDeliveredYet()
         Dim ID = CustomerOrder(10, 5)

@@ -356,7 +356,7 @@ Public Class ctlObjednavky
             End If
 
             If iIDPodprodukt > 0 Then
-                qryProduct = " WHERE ID_Podprodukt =" & iIDPodprodukt & " "
+                qryProduct = " WHERE ID_Produkt =" & iIDPodprodukt & " "
                 qry = "SELECT * from (" & qry & ") DTBLTEXT " & qryProduct
             End If
 
