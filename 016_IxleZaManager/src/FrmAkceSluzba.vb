@@ -30,8 +30,9 @@ Public Class FrmAkceSluzba
         iID = ID
         iIDPartner = IDPartner
         iIDPrijemce = IDPrijemce
-        iIDTypKarty = Core.NETCore.Produkty.UI.Typ(iIDProdukt)
         Nacist()
+        ' The card type is that of the line's product, which Nacist reads into iIDProdukt.
+        iIDTypKarty = Core.NETCore.Produkty.UI.Typ(iIDProdukt)
         ' This is set only after Nacist. Until then the ValueChanged handlers skip their work, so
         ' the loaded values are not replaced.
         iLoaded = True

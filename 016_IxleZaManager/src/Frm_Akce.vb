@@ -103,12 +103,13 @@ Partial Public Class Frm_Akce
         iID = ID
         iIDPartner = IDPartner
         iIDPrijemce = IDPrijemce
-        iIDTypKarty = Core.NETCore.Produkty.UI.Typ(iIDProdukt)
 
         ' iLoaded is set only after Nacist returns, so it is still False for everything that runs
         ' during loading. Anything that must tell loading apart from a user edit depends on this
         ' order.
         Me.Nacist()
+        ' The card type is that of the line's product, which Nacist reads into iIDProdukt.
+        iIDTypKarty = Core.NETCore.Produkty.UI.Typ(iIDProdukt)
         iLoaded = True
 
     End Sub
