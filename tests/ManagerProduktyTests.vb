@@ -103,13 +103,36 @@ Public Class ManagerProduktyTests
         Assert.Equal(Prvni, CInt(Value("SELECT ID_Produkt FROM SKLAD_Kosik WHERE ID=@ID", Id)))
     End Sub
 
-    ''' <summary>Closing the list without choosing a product adds nothing to the basket.</summary>
+    ''' <summary>
+    ''' Closing the list without choosing a product adds nothing to the basket. Before that, the
+    ''' replacements load again for the one chosen there (Enter), the grid's table left to the window's
+    ''' thread, and the position button with no product row chosen does nothing.
+    ''' </summary>
     <Fact>
     Public Sub ClosingTheListAddsNothing()
         Dim Skupina = Insert("INSERT INTO SKLAD_Produkty (ID_Level, Kod_Zbozi) VALUES (1, N'TEST016EK')")
         Insert("INSERT INTO SKLAD_Produkty (ID_Level, ID_Parent, Kod_Zbozi) VALUES (2, " & Skupina & ", N'TEST016EP4')")
         Dim Zakaznik = Insert("INSERT INTO SYSTEM_Kontakty (NazevFirmy, Je_Provozovna, JeOdberatel) VALUES (N'Test 016E B', 0, 1)")
-        Assert.Equal(-1, PridatSkupinu(Of IxleZa.Manager.frmListProducts)(Skupina, Zakaznik, Core.Settings.User.ConatactCenter.EProductListInterface.Compact, Sub(Seznam) Seznam.Close()))
+        Dim Vlakno = Threading.Thread.CurrentThread.ManagedThreadId, Cizi As Boolean
+        Assert.Equal(-1, PridatSkupinu(Of IxleZa.Manager.frmListProducts)(Skupina, Zakaznik, Core.Settings.User.ConatactCenter.EProductListInterface.Compact,
+                               Sub(Seznam)
+                                   Dim Nahrady = Find(Of Control)(Seznam, "CtlReplacing2")
+                                   Dim NGrd = Find(Of UltraGrid)(Nahrady, "Grd")
+                                   Dim Nacteno As Func(Of Boolean) = Function() NGrd.DataSource IsNot Nothing AndAlso Not Find(Of Control)(Nahrady, "pnProgress").Visible
+                                   Dim Konec = Now.AddSeconds(20)
+                                   While Not Nacteno() AndAlso Now < Konec : Application.DoEvents() : End While
+                                   Dim Tabulka = CType(NGrd.DataSource, DataTable)
+                                   AddHandler Tabulka.TableCleared, Sub() Cizi = Cizi OrElse Threading.Thread.CurrentThread.ManagedThreadId <> Vlakno
+                                   AddHandler Tabulka.RowChanged, Sub() Cizi = Cizi OrElse Threading.Thread.CurrentThread.ManagedThreadId <> Vlakno
+                                   NGrd.Rows(0).Selected = True
+                                   GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(NGrd, {New KeyEventArgs(Keys.Enter)})
+                                   Konec = Now.AddSeconds(20)
+                                   While Not Nacteno() AndAlso Now < Konec : Application.DoEvents() : End While
+                                   Find(Of UltraGrid)(Seznam, "Grd").Selected.Rows.Clear()
+                                   InventuraTests.Klik(Find(Of Control)(Seznam, "btnEditPosition"))
+                                   Seznam.Close()
+                               End Sub))
+        Assert.False(Cizi)
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Kosik WHERE ID_Zakaznik=@ID", Zakaznik)))
     End Sub
 

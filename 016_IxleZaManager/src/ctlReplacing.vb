@@ -175,9 +175,9 @@ Public Class ctlReplacing
                                     "WHERE		Skupiny.ID in (" & ReplacingIDList & ") " & _
                                     "			) DTBL order by Sort1, Sort2, Sort3, Sort4, Priorita Desc "
 
-            ' The shared table is cleared before the fill so that repeated loads do not append
-            ' rows to earlier results.
-            Me.iData.Clear()
+            ' Each load fills a new table so that repeated loads do not append rows to earlier
+            ' results, and the table bound to the grid is not changed from this thread.
+            Me.iData = New DataTable
             BG.ReportProgress(90, "Zobrazení dat")
 
             ' With AcceptChangesDuringFill off, the filled rows stay in the Added state.

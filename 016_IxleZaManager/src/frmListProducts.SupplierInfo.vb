@@ -343,8 +343,9 @@ Partial Public Class frmListProducts
         ' level does nothing.
         Select Case SettingForSkladProdukty.LocationLevel(Me.iIDSklad)
             Case SettingForSkladProdukty.WHLocationLevel.Karta
-                ' Only the first selected row is used. An empty or zero stock card ID shows a
-                ' message instead of the editor.
+                ' Only the first selected row is used; with none selected nothing is done. An
+                ' empty or zero stock card ID shows a message instead of the editor.
+                If Grd.Selected.Rows.Count = 0 Then Exit Sub
                 Dim iidToEdit As Integer = Val(Grd.Selected.Rows(0).Cells("IDSkladKarta").Value & "")
                 If iidToEdit > 0 Then
                     Dim frm As New frmPosition(iidToEdit, SettingForSkladProdukty.LocationLevel(Me.iIDSklad))
