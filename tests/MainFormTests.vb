@@ -85,6 +85,12 @@ Public Class MainFormTests
         Dim Both = Children("Core.Ciselniky.SeznamCiselniku")
         Assert.Equal(2, Both.Count)
         Assert.EndsWith(" [1]", Both(1).Text)
+        ' The accounting receivables list is not the payables list that is open: it opens beside it.
+        MainWindow.RunModule("ZAVAZKY_SEZNAM_UCETNI")
+        MainWindow.RunModule("POHLEDAVKY_SEZNAM_UCETNI")
+        MainWindow.RunModule("POHLEDAVKY_SEZNAM_UCETNI")
+        Assert.Equal({IxleZa.Banka.frmDRListAccounting.TypSeznamu.Zavazky, IxleZa.Banka.frmDRListAccounting.TypSeznamu.Pohledavky},
+                     Children("IxleZa.Banka.frmDRListAccounting").Select(Function(f) CType(f, IxleZa.Banka.frmDRListAccounting).Typ).ToArray)
     End Sub
 
     <Fact>

@@ -1319,10 +1319,11 @@ Partial Public Class MainForm
 
                     If AccessRightManager.OveritOpravneni(118) = False Then Exit Sub
 
-                    Dim F As Type = GetType(frmDRListAccounting)
+                    ' An open window is reused only when it lists the same kind.
+                    Dim F As frmDRListAccounting = Me.MdiChildren.OfType(Of frmDRListAccounting).FirstOrDefault(Function(x) x.Typ = Banka.frmDRListAccounting.TypSeznamu.Zavazky)
 
-                    If Not NewWindow And ExistsForm(F.FullName) Then
-                        DirectCast(GetFormByTypeID(F.FullName), Control).BringToFront()
+                    If Not NewWindow And F IsNot Nothing Then
+                        F.BringToFront()
                     Else
                         ' The list kind is chosen only through the constructor argument.
                         Result = New frmDRListAccounting(Banka.frmDRListAccounting.TypSeznamu.Zavazky)
@@ -1332,10 +1333,11 @@ Partial Public Class MainForm
 
                     If AccessRightManager.OveritOpravneni(118) = False Then Exit Sub
 
-                    Dim F As Type = GetType(frmDRListAccounting)
+                    ' An open window is reused only when it lists the same kind.
+                    Dim F As frmDRListAccounting = Me.MdiChildren.OfType(Of frmDRListAccounting).FirstOrDefault(Function(x) x.Typ = Banka.frmDRListAccounting.TypSeznamu.Pohledavky)
 
-                    If Not NewWindow And ExistsForm(F.FullName) Then
-                        DirectCast(GetFormByTypeID(F.FullName), Control).BringToFront()
+                    If Not NewWindow And F IsNot Nothing Then
+                        F.BringToFront()
                     Else
                         ' The list kind is chosen only through the constructor argument.
                         Result = New frmDRListAccounting(Banka.frmDRListAccounting.TypSeznamu.Pohledavky)

@@ -26,6 +26,15 @@ Public Class frmDRListAccounting
     ''' At 0 or below, only the fixed 0.009 minimum on the remainder applies.
     ''' </summary>
     Private iTolerance As Double = 0
+
+    ''' <summary>
+    ''' The kind of list shown. The main window reuses an open window only for the same kind.
+    ''' </summary>
+    Public ReadOnly Property Typ As TypSeznamu
+        Get
+            Return iTypSeznamu
+        End Get
+    End Property
     
 #End Region
 
