@@ -110,6 +110,41 @@ Public Class ProduktyObrazovkyTests
         IO.File.Delete(Soubor)
     End Sub
 
+    ''' <summary>
+    ''' The structure's ImportCelniKody (Import_CelniKody) stores each row's customs code on its group
+    ''' or subgroup, and its summary counts the stored rows and the row without a code as ignored.
+    ''' </summary>
+    <Fact>
+    Public Sub SkladStruktura_CustomsCodeImportStoresCodesAndCountsRows()
+        Dim Vysledek As String = ""
+        Using F As New IxleZa.Produkty.frmStruktura With {.ModuleKey = "SKLAD_STRUKTURA"}
+            F.Show()
+            Nastroj(F, "ImportCelniKody")
+            Using I = Application.OpenForms.OfType(Of IxleZa.Produkty.Import_CelniKody).Last
+                Dim Zdroj = Find(Of Core.ctlDataSource)(I, "CtlDataSource1")
+                ProduktyTests.Zapsat("Skupina;Podskupina;Kod" & vbCrLf & "T022E C1;;8708" & vbCrLf & "T022E C1;T022E C2;870830" & vbCrLf & "T022E C3;;" & vbCrLf, Zdroj.ImportFileType)
+                Zdroj.SelectDataFile(ProduktyTests.Soubor)
+                For Each m In {"cboSkupina:Skupina", "cboPodskupina:Podskupina", "cboCelniKod:Kod"}
+                    Dim Combo = Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(I, m.Split(":"c)(0))
+                    Combo.SelectedIndex = Combo.Items.Cast(Of Infragistics.Win.ValueListItem).ToList.FindIndex(Function(v) v.DisplayText = m.Split(":"c)(1))
+                Next
+                Find(Of Button)(I, "BtnStart").PerformClick()
+                Dim Until = Now.AddSeconds(60)
+                Do While Not Application.OpenForms.OfType(Of IxleZa.Produkty.Import_CelniSkupinyResult).Any AndAlso Now < Until
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(20)
+                Loop
+                Using R = Application.OpenForms.OfType(Of IxleZa.Produkty.Import_CelniSkupinyResult).Single
+                    Vysledek = R.Controls.OfType(Of TextBox).Single.Text
+                End Using
+            End Using
+        End Using
+        IO.File.Delete(ProduktyTests.Soubor)
+        Assert.Equal("8708|870830", CStr(Value("SELECT G.CelniKod + '|' + P.CelniKod FROM SKLAD_CIS_ProduktoveSkupiny G JOIN SKLAD_CIS_ProduktoveSkupiny P ON P.ID_Parent=G.ID AND P.ID_Level=2 WHERE G.Nazev='T022E C1' AND G.ID_Level=1 AND P.Nazev='T022E C2'")))
+        Assert.Contains("Úspěšně importováno: 2", Vysledek)
+        Assert.Contains("Ignorováno: 1", Vysledek)
+    End Sub
+
     <Fact>
     Public Sub AkceInfo_ActionWithItsItemShown()
         Dim Akce = CInt(Value("INSERT INTO SKLAD_Produkty_Akce (Nazev, Popis, Datum_Od, Datum_Do) VALUES ('T022E Akce', 'Jarni sleva', '2026-03-01', '2026-03-31'); SELECT SCOPE_IDENTITY()"))

@@ -79,7 +79,7 @@ Public Class ProduktyTests
     ''' dBase III table of text fields in code page 852 (a row whose first cell begins with * is a
     ''' deleted record) or text.
     ''' </summary>
-    Private Shared Sub Zapsat(Radky As String, Typ As Core.ctlDataSource.ImportType)
+    Friend Shared Sub Zapsat(Radky As String, Typ As Core.ctlDataSource.ImportType)
         Dim Bunky = Radky.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(r) r.Split(";"c)).ToList
         System.IO.File.Delete(Soubor)
         If Typ = Core.ctlDataSource.ImportType.Excel Then

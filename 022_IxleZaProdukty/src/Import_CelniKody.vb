@@ -125,28 +125,39 @@ Public Class Import_CelniKody
                 CelniKod = Trim(CtlDataSource1.Data.Item(cboCelniKod.SelectedItem.DisplayText) & "")
 
                 ' Appending "" to a cell turns an empty cell into "", so a blank cell counts as
-                ' length 0. Rows without a tariff code change nothing but are still counted in
-                ' progress.
+                ' length 0. Rows without a tariff code change nothing, count as ignored and are
+                ' still counted in progress.
                 If CelniKod.Length > 0 Then
                     ' With no subgroup, the code is stored on the group. With a subgroup, it is
-                    ' stored on the subgroup under that group. Rows with no group are skipped.
+                    ' stored on the subgroup under that group. Rows with no group are ignored.
                     If Podskupina.Length = 0 Then
                         ' se nejedna o pozozku
                         If Skupina.Length > 0 Then
                             Dim SkupinaID As Integer = Struktura.AddSkupina(Skupina, -1)
                             Struktura.CelniKod(SkupinaID) = CelniKod
+                            UspesneImporty.Add(Skupina)
+                        Else
+                            IgnorovaneImporty.Add(Skupina)
                         End If
                     ElseIf Podskupina.Length > 0 Then
                         ' se jedna o podskupinu
                         If Skupina.Length > 0 Then
                             Dim SkupinaID As Integer = Struktura.AddSkupina(Skupina, -1)
                             Dim PodskupinaID As Integer = Struktura.AddPodskupina(Podskupina, SkupinaID, -1)
-                            ' The code is stored only when AddPodskupina returns a positive ID.
+                            ' The code is stored only when AddPodskupina returns a positive ID;
+                            ' otherwise the row counts as failed.
                             If PodskupinaID > 0 Then
                                 Struktura.CelniKod(PodskupinaID) = CelniKod
+                                UspesneImporty.Add(Podskupina)
+                            Else
+                                ChybneImporty.Add(Podskupina)
                             End If
+                        Else
+                            IgnorovaneImporty.Add(Podskupina)
                         End If
                     End If
+                Else
+                    IgnorovaneImporty.Add(Skupina)
                 End If
 
                 ' The progress value is the 1-based row number, not a percentage. The bar maximum
