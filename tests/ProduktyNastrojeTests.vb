@@ -6,7 +6,8 @@ Imports Infragistics.Win.UltraWinGrid
 ''' 022 Produkty's tools that no screen of the first commit opens, hosted as their callers would
 ''' host them: merging two group cards (frmMerge) and the duplicate cards (frmMergeGroup), the
 ''' product and group filters, the common name of products (dr_Nazev), the linked-products list,
-''' the price-label template choice (TiskCenovky) and the e-shop folders of groups.
+''' the price-label template choice (TiskCenovky), the e-shop folders of groups and a product's
+''' price levels (Synaptic_Podpora_Ceny).
 ''' </summary>
 <Collection("Start")>
 Public Class ProduktyNastrojeTests
@@ -45,7 +46,7 @@ Public Class ProduktyNastrojeTests
         Return CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Level, ID_Parent, TecDoc_BrandName, Datum_Vytvoreni) VALUES ('" & Kod & "', " & If(Parent > 0, 2, 1) & ", " & Parent & ", '" & Znacka & "', '" & Vytvoreno & "'); SELECT SCOPE_IDENTITY()"))
     End Function
 
-    Private Shared Sub Nastroj(F As Form, Key As String)
+    Private Shared Sub Nastroj(F As Control, Key As String)
         Dim Lista = DirectCast(F.GetType.GetProperty("UltraToolbarsManager1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(F), Infragistics.Win.UltraWinToolbars.UltraToolbarsManager)
         GetType(Infragistics.Win.UltraWinToolbars.UltraToolbarsManager).GetMethod("OnToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Lista, {Lista.Tools(Key)})
     End Sub
@@ -170,6 +171,22 @@ Public Class ProduktyNastrojeTests
             Nastroj(F, "Delete")
         End Using
         Assert.Equal(0, CInt(Value("SELECT count(*) FROM SKLAD_Produkty_VazaneProdukty WHERE ID=@ID", Vazba)))
+    End Sub
+
+    ''' <summary>
+    ''' A product's price levels (Synaptic_Podpora_Ceny): Delete with no level selected asks nothing
+    ''' and raises no error.
+    ''' </summary>
+    <Fact>
+    Public Sub PodporaCeny_DeleteWithNoLevelSelectedDoesNothing()
+        Using F As New Form, C As New IxleZa.Produkty.Synaptic_Podpora_Ceny With {.p_PodproduktID = Karta("T022N10")}
+            F.Controls.Add(C)
+            F.Show()
+            C.Nacist_Skupiny()
+            Find(Of UltraGrid)(C, "Grd").Selected.Rows.Clear()
+            Nastroj(C, "Delete")
+        End Using
+        Assert.Empty(Shown)
     End Sub
 
     <Fact>

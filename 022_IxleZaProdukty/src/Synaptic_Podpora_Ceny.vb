@@ -112,9 +112,11 @@ Public Class Synaptic_Podpora_Ceny
 
     ''' <summary>
     ''' Removes the individual discount of the first selected level. After the reload, Get_Rabat
-    ''' finds no row and that level shows 0 % at the counter price.
+    ''' finds no row and that level shows 0 % at the counter price. With no level selected nothing
+    ''' is asked or removed.
     ''' </summary>
     Private Sub Delete()
+        If Grd.Selected.Rows.Count = 0 Then Exit Sub
         If Ixleza.Controls.UI.MsgboxTranslated(Translator.LocalizedString(823), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Dim rs As New ADODB.Recordset
             ' Both values are Integers, so only numbers are concatenated into the statement.
