@@ -372,23 +372,35 @@ Public Class EDITests
 
     ''' <summary>
     ''' The settings of the MKSoft received-documents export (its type's settings button): the default
-    ''' export folder and the domestic VAT account on the MD side are each saved as entered.
+    ''' export folder and the domestic VAT account on the MD side are each saved as entered. The
+    ''' settings of Symfonia's issued and received documents save the default folder too, which they
+    ''' share: the received documents' settings open on the folder that the issued ones saved.
     ''' </summary>
     <Fact>
-    Public Sub ExportToOtherIS_MKSoftSettingsSaveTheFolderAndTheVATAccountApart()
+    Public Sub ExportToOtherIS_SettingsSaveTheFolderAndTheVATAccountApart()
+        Dim Slozka = Path.Combine(Path.GetTempPath, "editest_" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(Slozka)
+        Dim Otevreno As String = ""
         Using F As New IxleZa.EDI.FrmExport
             F.Show()
             Application.DoEvents()
-            Find(Of UltraComboEditor)(F, "cboExportType").Value = IxleZa.EDI.Export.ExportType.MKSoftPrijateDodaciListyXML
-            Assert.Empty(ErrorBoxes(Sub() GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(F, "btnSettings"), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)}),
-                                    Sub(D)
-                                        Find(Of Ixleza.Controls.ITextEditor)(D, "txtDefaultFolder").Text = Path.GetTempPath
-                                        Find(Of Ixleza.Controls.ITextEditor)(D, "txtTuzemskoDPH_MD").Text = "343100"
-                                        Find(Of Ixleza.Controls.IStandardButton)(D, "BtnOK").PerformClick()
-                                    End Sub))
+            For Each Krok In {(IxleZa.EDI.Export.ExportType.MKSoftPrijateDodaciListyXML, Path.GetTempPath), (IxleZa.EDI.Export.ExportType.SymfoniaVydaneDokladyCSV, Path.GetTempPath), (IxleZa.EDI.Export.ExportType.SymfoniaPrijateDokladyCSV, Slozka)}
+                Find(Of UltraComboEditor)(F, "cboExportType").Value = Krok.Item1
+                Assert.Empty(ErrorBoxes(Sub() GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(F, "btnSettings"), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)}),
+                                        Sub(D)
+                                            Otevreno = Find(Of Ixleza.Controls.ITextEditor)(D, "txtDefaultFolder").Text
+                                            Find(Of Ixleza.Controls.ITextEditor)(D, "txtDefaultFolder").Text = Krok.Item2
+                                            If Krok.Item1 = IxleZa.EDI.Export.ExportType.MKSoftPrijateDodaciListyXML Then Find(Of Ixleza.Controls.ITextEditor)(D, "txtTuzemskoDPH_MD").Text = "343100"
+                                            Find(Of Ixleza.Controls.IStandardButton)(D, "BtnOK").PerformClick()
+                                        End Sub))
+            Next
         End Using
+        Dim Ulozeno = IxleZa.EDI.Settings.Export.Pohoda.Shared.DefaultExportFolder(IxleZa.EDI.Export.ExportType.SymfoniaPrijateDokladyCSV)
+        Directory.Delete(Slozka)
         Assert.Equal(Path.GetTempPath, IxleZa.EDI.Settings.Export.MKSoft.PrijateDoklady.DefaultExportFolder)
         Assert.Equal("343100", IxleZa.EDI.Settings.Export.MKSoft.PrijateDoklady.PredkontaceTuzemskoDPH_MD)
+        Assert.Equal(Path.GetTempPath, Otevreno)
+        Assert.Equal(Slozka, Ulozeno)
     End Sub
 
     ''' <summary>

@@ -1,8 +1,8 @@
 Imports Core.My.Resources
 
 ''' <summary>
-''' Dialog that edits the Symfonia export accounts held in the shared export settings. Values load
-''' on construction and are written back only on OK.
+''' Dialog that edits the Symfonia export accounts held in the shared export settings and the
+''' export's default folder. Values load on construction and are written back only on OK.
 ''' </summary>
 Public Class setSymfonia
 
@@ -30,6 +30,7 @@ Public Class setSymfonia
         txtMASamochodID.Text = IxleZa.EDI.Settings.Export.Symfonia.Shared.KontoMASamochodID
 
         txtTrescOpis.Text = IxleZa.EDI.Settings.Export.Symfonia.Shared.TrescOpis
+        txtDefaultFolder.Text = IxleZa.EDI.Settings.Export.Pohoda.Shared.DefaultExportFolder(IxleZa.EDI.Export.ExportType.SymfoniaVydaneDokladyCSV)
 
     End Sub
     Private Sub FillComboStylZaokrouhleni(ByVal IDSelected As Integer)
@@ -93,6 +94,7 @@ Public Class setSymfonia
         IxleZa.EDI.Settings.Export.Symfonia.Shared.KontoMASamochodID = txtMASamochodID.Text
 
         IxleZa.EDI.Settings.Export.Symfonia.Shared.TrescOpis = txtTrescOpis.Text
+        IxleZa.EDI.Settings.Export.Pohoda.Shared.DefaultExportFolder(IxleZa.EDI.Export.ExportType.SymfoniaVydaneDokladyCSV) = txtDefaultFolder.Text
 
     End Sub
 

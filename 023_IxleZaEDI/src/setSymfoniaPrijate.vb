@@ -13,7 +13,7 @@ Public Class setSymfoniaPrijate
     End Sub
 
     ''' <summary>
-    ''' Loads the same ten shared settings that Ulozit writes; when a field is added, both lists
+    ''' Loads the same eleven shared settings that Ulozit writes; when a field is added, both lists
     ''' must change together.
     ''' </summary>
     Private Sub Nacist()
@@ -27,6 +27,7 @@ Public Class setSymfoniaPrijate
         txtWNWntBT.Text = IxleZa.EDI.Settings.Export.Symfonia.[Shared].txtWNWntBT
         txtMAWntNT.Text = IxleZa.EDI.Settings.Export.Symfonia.[Shared].txtMAWntNT
         txtMAWntBT.Text = IxleZa.EDI.Settings.Export.Symfonia.[Shared].txtMAWntBT
+        txtDefaultFolder.Text = IxleZa.EDI.Settings.Export.Pohoda.[Shared].DefaultExportFolder(IxleZa.EDI.Export.ExportType.SymfoniaPrijateDokladyCSV)
 
     End Sub
 
@@ -78,6 +79,7 @@ Public Class setSymfoniaPrijate
         IxleZa.EDI.Settings.Export.Symfonia.[Shared].txtWNWntBT = txtWNWntBT.Text
         IxleZa.EDI.Settings.Export.Symfonia.[Shared].txtMAWntNT = txtMAWntNT.Text
         IxleZa.EDI.Settings.Export.Symfonia.[Shared].txtMAWntBT = txtMAWntBT.Text
+        IxleZa.EDI.Settings.Export.Pohoda.[Shared].DefaultExportFolder(IxleZa.EDI.Export.ExportType.SymfoniaPrijateDokladyCSV) = txtDefaultFolder.Text
     End Sub
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
