@@ -266,14 +266,14 @@ insert into dbo.ixl_names (lname, name) values ('id_typceny', 'ID_TypCeny'), ('d
 GO
 
 -- PostgreSQL
--- sp_UCTO_Rozvaha @Typ, @IDVykaz, @Rok, @Mesic, @DatumOd, @DatumDo: compiles balance sheet @IDVykaz from
--- the journal, for the year @Rok (@Typ 1), the year up to the end of month @Mesic (2) or the dates
--- 'dd.MM.yyyy hh:mm:ss' @DatumOd to @DatumDo (3). Each asset and liability account's balance (assets
--- debit less credit, liabilities credit less debit; the year's closing entries, ID_TypOperace 1 and 2 of
--- sp_UCTO_Uzaverka, left out) goes to its balance sheet line (IDRadek_Rozvaha;
--- an adjustment account's to the line's correction), an account without a line to line -1; then each
--- sum line (JeSoucet) gets its formula's value, lines taken in ID order.
-create or replace function dbo.sp_ucto_rozvaha(typ integer, idvykaz integer, rok integer, mesic integer, datumod text, datumdo text) returns void
+-- sp_UCTO_Rozvaha @Typ, @IDVykaz, @Rok, @Mesic, @DatumOd, @DatumDo, @IDStredisko: compiles balance sheet
+-- @IDVykaz from the journal, for the year @Rok (@Typ 1), the year up to the end of month @Mesic (2) or the
+-- dates 'dd.MM.yyyy hh:mm:ss' @DatumOd to @DatumDo (3), of the cost centre @IDStredisko (-1 all). Each
+-- asset and liability account's balance (assets debit less credit, liabilities credit less debit; the
+-- year's closing entries, ID_TypOperace 1 and 2 of sp_UCTO_Uzaverka, left out) goes to its balance sheet
+-- line (IDRadek_Rozvaha; an adjustment account's to the line's correction), an account without a line to
+-- line -1; then each sum line (JeSoucet) gets its formula's value, lines taken in ID order.
+create or replace function dbo.sp_ucto_rozvaha(typ integer, idvykaz integer, rok integer, mesic integer, datumod text, datumdo text, idstredisko integer) returns void
 language plpgsql as $$
 declare
     od timestamp; do_ timestamp; r record; alg text; v numeric;
@@ -293,10 +293,10 @@ begin
     from dbo.ucto_predkontace p
     join (select u.ucet, sum(u.md) - sum(u.dl) as zustatek
           from (select uct_md_raw as ucet, uct_md_castka as md, 0 as dl from dbo.ucto_denik
-                where datum >= od and datum < do_ and coalesce(id_typoperace, 0) not in (1, 2)
+                where datum >= od and datum < do_ and coalesce(id_typoperace, 0) not in (1, 2) and (idstredisko = -1 or id_stredisko = idstredisko)
                 union all
                 select uct_dl_raw, 0, uct_dl_castka from dbo.ucto_denik
-                where datum >= od and datum < do_ and coalesce(id_typoperace, 0) not in (1, 2)) u
+                where datum >= od and datum < do_ and coalesce(id_typoperace, 0) not in (1, 2) and (idstredisko = -1 or id_stredisko = idstredisko)) u
           group by u.ucet) s on s.ucet = p.cislo
     where p.id_typuctu in (1, 2)
     group by coalesce(p.idradek_rozvaha, -1);

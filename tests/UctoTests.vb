@@ -557,15 +557,19 @@ Public Class UctoTests
         Try
             Value("UPDATE UCTO_Predkontace SET IDRadek_Rozvaha=@ID WHERE Cislo='311901'", Pohledavky)
             Value("UPDATE UCTO_Predkontace SET IDRadek_Rozvaha=@ID WHERE Cislo='221901'", Banka)
-            ' An invoice of 1000, 400 of it paid to the bank; the entry of the year before is left out.
-            Value("INSERT INTO UCTO_Denik (Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka) VALUES " &
-                  "('20250610', '311901', '604901', 1000, 1000), ('20250701', '221901', '311901', 400, 400), ('20241231', '311901', '604901', 50, 50)")
+            ' An invoice of 1000, 400 of it paid to the bank, in centre 1; the entry of the year before
+            ' and that of another centre, the statement being made for centre 1, are left out.
+            Value("INSERT INTO UCTO_Denik (Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka, ID_Stredisko) VALUES " &
+                  "('20250610', '311901', '604901', 1000, 1000, 1), ('20250701', '221901', '311901', 400, 400, 1), ('20241231', '311901', '604901', 50, 50, 1), " &
+                  "('20250611', '311901', '604901', 70, 70, 2)")
             Using F = Open(New FrmVykazy)
                 Dim Seznam = Find(Of Vykaz_Rozvaha_Seznam)(F, "Vykaz_Rozvaha_Seznam1")
                 WithDialog(Of Add_Rozvaha)(Sub() ClickTool(Seznam, "Nová"),
                                            Sub(Dlg)
                                                Find(Of Ixleza.Controls.IStandardOption)(Dlg, "OptRok").Checked = True
                                                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboRok").Value = 2025
+                                               Find(Of Ixleza.Controls.IStandardCheckBox)(Dlg, "ChkStredisko").Checked = True
+                                               Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboStredisko").Value = 1
                                                Find(Of Ixleza.Controls.IStandardButton)(Dlg, "BtnOK").PerformClick()
                                            End Sub)
                 Vykaz = CInt(Value("SELECT max(ID) FROM UCTO_VYKAZ_Rozvaha"))

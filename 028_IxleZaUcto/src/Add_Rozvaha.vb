@@ -214,8 +214,10 @@ Public Class Add_Rozvaha
         Try
             Core.NETCore.UserInterface.UI.TaskShow(Nothing, "Generování výkazu", "Generování výkazu", "Probíhá generování výkazu 'Rozvaha'")
             ' sp_UCTO_Rozvaha arguments are: type (1 year, 2 month, 3 date range), statement ID,
-            ' year, month, date from, date to. Parts not used by the mode are -1 or null.
-            CM.CommandText = "EXEC sp_UCTO_Rozvaha 1," & IDVykaz & "," & Rok & ",-1,null,null"
+            ' year, month, date from, date to, cost centre (-1 all). Parts not used by the mode
+            ' are -1 or null.
+            CM.CommandText = "EXEC sp_UCTO_Rozvaha 1," & IDVykaz & "," & Rok & ",-1,null,null,@IDStredisko"
+            CM.Parameters.AddWithValue("@IDStredisko", IDStredisko)
             CM.Connection = Core.NETCore.Database.Connection
             CM.ExecuteNonQuery()
         Catch ex As Exception
@@ -232,7 +234,8 @@ Public Class Add_Rozvaha
         Dim CM As New SqlClient.SqlCommand
         Try
             Core.NETCore.UserInterface.UI.TaskShow(Nothing, "Generování výkazu", "Generování výkazu", "Probíhá generování výkazu 'Rozvaha'")
-            CM.CommandText = "EXEC sp_UCTO_Rozvaha 2," & IDVykaz & "," & Rok & "," & Mesic & ",null,null"
+            CM.CommandText = "EXEC sp_UCTO_Rozvaha 2," & IDVykaz & "," & Rok & "," & Mesic & ",null,null,@IDStredisko"
+            CM.Parameters.AddWithValue("@IDStredisko", IDStredisko)
             CM.Connection = Core.NETCore.Database.Connection
             CM.ExecuteNonQuery()
         Catch ex As Exception
@@ -250,7 +253,8 @@ Public Class Add_Rozvaha
             ' Both dates are sent as string literals in dd.MM.yyyy plus 00:00:00, so any time part
             ' of the picker values is dropped. For example, 5 March 2024 becomes '05.03.2024
             ' 00:00:00'. The server has to parse that format.
-            CM.CommandText = "EXEC sp_UCTO_Rozvaha 3," & IDVykaz & ",-1,-1,'" & Format(DatumOd, "dd.MM.yyyy") & " 00:00:00','" & Format(DatumDo, "dd.MM.yyyy") & " 00:00:00'"
+            CM.CommandText = "EXEC sp_UCTO_Rozvaha 3," & IDVykaz & ",-1,-1,'" & Format(DatumOd, "dd.MM.yyyy") & " 00:00:00','" & Format(DatumDo, "dd.MM.yyyy") & " 00:00:00',@IDStredisko"
+            CM.Parameters.AddWithValue("@IDStredisko", IDStredisko)
             CM.Connection = Core.NETCore.Database.Connection
             CM.ExecuteNonQuery()
         Catch ex As Exception
