@@ -700,8 +700,13 @@ Public Class UctoTests
                 Application.DoEvents()
                 Dim Rucni = Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmZaklady_Dane_A4_A5_ZSRucni")
                 Rucni.Value = 1234.56D
+                ' A document put into section 1 after the statement was made counts in A1 once filtered.
+                Doklady.Add(CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, Datum_ZdanPlneni, ID_Kontakt) VALUES ('FV-KH-A1', getdate(), getdate(), @ID); SELECT SCOPE_IDENTITY()", Partner)))
+                Value("INSERT INTO DOKLADY_DPH (ID_Doklad, Sazba, Zaklad, Dan, SDani) VALUES (@ID, 21, 100, 21, 121); " &
+                      "INSERT INTO UCTO_Kontrolni_Hlaseni_Polozka (ID_Kontrolni_Hlaseni, ID_Sekce, ID_Dokladu) VALUES (" & Hlaseni & ", 1, @ID)", Doklady.Last())
                 Find(Of Ixleza.Controls.IStandardButton)(F, "IStandardButton2").PerformClick()
                 Assert.Equal(1234.56D, CDec(Rucni.Value))
+                Assert.Equal(121D, CDec(Value("SELECT Zaklady_Dane_A1 FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Sekce=9 AND ID_Kontrolni_Hlaseni=@ID", Hlaseni)))
                 ' The XML export (of a statement with the company's DIC) says it is done only when the
                 ' file is written: not into a missing folder.
                 Value("UPDATE UCTO_Kontrolni_Hlaseni SET DIC='CZ12345678' WHERE ID=@ID", Hlaseni)

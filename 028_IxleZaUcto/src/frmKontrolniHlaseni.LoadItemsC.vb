@@ -189,9 +189,9 @@ Partial Public Class frmKontrolniHlaseni
 
         Else
             ' The update rewrites the section 9 row of this statement only. It leaves the computed
-            ' A4_A5 columns and A1 as they are.
+            ' A4_A5 columns as they are.
             CMD.CommandText = "UPDATE UCTO_Kontrolni_Hlaseni_Polozka SET " _
-          & " Zaklady_Dane_A2 = " & cSQLnum(SumaC21) & ",Zaklady_Dane_B1_ZS = " & cSQLnum(SumaC23D) & ",Zaklady_Dane_B1_SS = " & cSQLnum(SumaC23DS) & ",Zaklady_Dane_B2_B3_ZS = " & cSQLnum(C22Suma) & ",Zaklady_Dane_B2_B3_SS = " & cSQLnum(SumaC22S) & ",Zaklady_Dane_A4_A5_ZS_Rucni = " & cSQLnum(SumaC20RucniZ) & ",Zaklady_Dane_A4_A5_SS_Rucni = " & cSQLnum(SumaC20RucniS) & "" _
+          & " Zaklady_Dane_A2 = " & cSQLnum(SumaC21) & ",Zaklady_Dane_A1 = " & cSQLnum(SumaC23) & ",Zaklady_Dane_B1_ZS = " & cSQLnum(SumaC23D) & ",Zaklady_Dane_B1_SS = " & cSQLnum(SumaC23DS) & ",Zaklady_Dane_B2_B3_ZS = " & cSQLnum(C22Suma) & ",Zaklady_Dane_B2_B3_SS = " & cSQLnum(SumaC22S) & ",Zaklady_Dane_A4_A5_ZS_Rucni = " & cSQLnum(SumaC20RucniZ) & ",Zaklady_Dane_A4_A5_SS_Rucni = " & cSQLnum(SumaC20RucniS) & "" _
           & ",Zaklady_Dane_B2_B3_ZS_Rucni = " & cSQLnum(_21Suma) & ",Zaklady_Dane_B2_B3_SS_Rucni = " & cSQLnum(SumaC22Rucni) & ",Datum_Vytvoreni = GetDate() ,ID_Uzivatele = " & CurrentConnection.mdCurrent.User.ID & " WHERE ID_Sekce = " & 9 & "  AND ID_Kontrolni_Hlaseni = " & IDKh
             CMD.ExecuteNonQuery()
 
