@@ -117,6 +117,48 @@ Public Class SkladSpravaTests
     End Sub
 
     <Fact>
+    Public Sub PrirazeniVeSkladuPozice()
+        ' CreateConnection on a position of another warehouse: the product picked from its group gets
+        ' its card of that warehouse; at group level (setting 70000003 = 2) the group itself is linked.
+        Dim Sklad = CInt(Value("INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Stredisko, ID_Level, Number, Name, Archivace) VALUES (1, 1, N'T35', N'Test 035 sklad', 0); SELECT SCOPE_IDENTITY()"))
+        Dim Skupina = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi) VALUES (N'T035G'); SELECT SCOPE_IDENTITY()"))
+        Dim Produkt = CInt(Value("INSERT INTO SKLAD_Produkty (Kod_Zbozi, ID_Parent) VALUES (N'T035G-1', @ID); SELECT SCOPE_IDENTITY()", Skupina))
+        Dim Pozice = {"21", "22"}.Select(Function(r) CInt(Value("INSERT INTO SKLAD_CIS_Pozice (ID_Sklad, Sektor, Regal) VALUES (@ID, N'T35', N'" & r & "'); SELECT SCOPE_IDENTITY()", Sklad))).ToArray
+        Try
+            Dim F As New IxleZa.Sklad.Sprava.frmSpravceUmisteni
+            F.Show()
+            ClickTool(F, "Aktualizovat")
+            Dim Grid = Find(Of UltraGrid)(F, "grd")
+            Dim Pripojit = Sub(ID As Integer)
+                               Vybrat(Grid, ID)
+                               Dialogs(Sub() ClickTool(F, "CreateConnection"),
+                                       Sub(D)
+                                           If TypeOf D Is IxleZa.Produkty.frmList_Skupiny Then
+                                               Dim Seznam = DirectCast(D, IxleZa.Produkty.frmList_Skupiny).Grd
+                                               Vybrat(Seznam, Skupina)
+                                               D.DialogResult = DialogResult.OK
+                                           Else
+                                               Find(Of ListBox)(D, "lstProdukty").SelectedValue = Produkt
+                                               Find(Of Button)(D, "btnOK").PerformClick()
+                                           End If
+                                       End Sub)
+                           End Sub
+            Pripojit(Pozice(0))
+            Assert.Equal(Sklad, CInt(Value("SELECT K.ID_Sklad FROM SKLAD_Karty_Pozice V JOIN SKLAD_Karty K ON K.ID=V.ID_SkladKarta WHERE V.ID_Pozice=@ID", Pozice(0))))
+            Value("INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (70000003, N'2')")
+            Pripojit(Pozice(1))
+            Assert.Equal(Skupina, CInt(Value("SELECT ID_Skupina FROM SKLAD_Karty_Skupiny_Pozice WHERE ID_Sklad=" & Sklad & " AND ID_Pozice=@ID", Pozice(1))))
+        Finally
+            Value("DELETE FROM Z_SYSTEM_GLOBAL_SETTING WHERE SET_ID=70000003")
+            For Each ID In Pozice
+                Value("DELETE FROM SKLAD_Karty_Pozice WHERE ID_Pozice=@ID; DELETE FROM SKLAD_Karty_Skupiny_Pozice WHERE ID_Pozice=@ID", ID)
+            Next
+            Value("DELETE FROM SKLAD_Karty_Skupiny_PoziceZ WHERE ID_Skupina=@ID; DELETE FROM SKLAD_Karty WHERE ID_Produkt=" & Produkt & "; DELETE FROM SKLAD_Produkty WHERE ID=" & Produkt & " OR ID=@ID", Skupina)
+            Value("DELETE FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Sklad)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PrirazenouPoziciNelzeOdstranit()
         ' A position with a card opens locked (no Save; Copy leaves it as it is) and is not deleted (a
         ' message says why);

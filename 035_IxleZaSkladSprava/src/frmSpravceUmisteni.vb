@@ -433,19 +433,26 @@ Public Class frmSpravceUmisteni : Inherits Ixleza.Controls.IForm
                 Case "PrintUmisteni" : PrintUmisteni()
                 Case "PrintPolice" : PrintStitekPolice()
                 Case "DeleteConnection" : DeleteConnection()
-                ' The link is always made at card level with Karta.AddPozice and for the session
-                ' warehouse, whatever the location level or the warehouse of the selected
-                ' position.
+                ' The link is made for the warehouse of the selected position: at group level to the
+                ' picked group (as DeleteConnection reads it), otherwise to the card of the product
+                ' picked from it.
                 Case "CreateConnection"
                     Dim iIDProdukt As Integer
                     iIDProdukt = NETCore.Produkty.UI.GetNew.GetProdukt("", NETCore.Produkty.Enums.TypKarty.Zbozi, Enums.MetodaHledani.Obsahuje, False, False, True, NETCore.Produkty.Enums.FindOptions.Default)
                     If iIDProdukt > 0 Then
-                        Dim iID = NETCore.Produkty.UI.List_Produkty(iIDProdukt, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, False, -1, -1)
+                        Dim iIDSklad As Integer = NETCore.Database.ScalarID("SELECT ID_Sklad FROM SKLAD_CIS_Pozice WHERE ID=@ID", "@ID", Val(Me.grd.Selected.Rows(0).Cells("ID").Value & ""))
+                        If Setting.SettingForSkladProdukty.LocationLevel(iIDSklad) = Setting.SettingForSkladProdukty.WHLocationLevel.Group Then
+                            NETCore.Warehouse.SkladoveKarty.Skupina.AddPozice(Val(Me.grd.Selected.Rows(0).Cells("ID").Value & ""), iIDProdukt, iIDSklad)
+                            NETCore.Warehouse.SkladoveKarty.Skupina.UmisteniZjednodusene(iIDProdukt, iIDSklad) = NETCore.Warehouse.SkladoveKarty.Skupina.ZakladniPoziceDoZjednodusenePozice(iIDProdukt, iIDSklad)
+                            Me.grd.RefreshRowsSelected(IxlezaGridAsyncUpdater.RowRefreshMode.Full)
+                            Exit Select
+                        End If
+                        Dim iID = NETCore.Produkty.UI.List_Produkty(iIDProdukt, iIDSklad, False, -1, -1)
                         If iID > 0 Then
                             ' Only row 0 is used; Set_Tlacitka enables this tool only when exactly
                             ' one row is selected.
                             Dim iIDPozice As Integer = Val(Me.grd.Selected.Rows(0).Cells("ID").Value & "")
-                            Dim iIDSkladove_karty As Integer = NETCore.Warehouse.SkladoveKarty.Karta.GetID(iID, CurrentConnection.mdCurrent.GetCurrentSessionInfo.IDSklad, True)
+                            Dim iIDSkladove_karty As Integer = NETCore.Warehouse.SkladoveKarty.Karta.GetID(iID, iIDSklad, True)
                             NETCore.Warehouse.SkladoveKarty.Karta.AddPozice(iIDPozice, iIDSkladove_karty)
                             NETCore.Warehouse.SkladoveKarty.Karta.UmisteniZjednodusene(iIDSkladove_karty) = NETCore.Warehouse.SkladoveKarty.Karta.ZakladniPoziceDoZjednodusenePozice(iIDSkladove_karty)
                             Me.grd.RefreshRowsSelected(IxlezaGridAsyncUpdater.RowRefreshMode.Full)
