@@ -226,9 +226,10 @@ Public Class StatistikyPrehledTests
     <InlineData("10")>
     Public Sub ObratyOdberatelu_CountTheCustomersIssueOnce(Key As String)
         ' The customers' turnover (9) and its course (10): today's issue to a customer who has the
-        ' same phone number twice; a line with a buying price and no quantity adds nothing.
-        For i = 1 To 2
-            Insert("SYSTEM_Kontakty_SeznamKontaktu", "INSERT INTO SYSTEM_Kontakty_SeznamKontaktu (KontaktID, TypKontaktuID, ObsahKontaktu) VALUES (" & Odberatel1 & ", 421, N'777041')")
+        ' same phone number twice and another one, counted on one row; a line with a buying price
+        ' and no quantity adds nothing.
+        For Each Telefon In {"777041", "777041", "777042"}
+            Insert("SYSTEM_Kontakty_SeznamKontaktu", "INSERT INTO SYSTEM_Kontakty_SeznamKontaktu (KontaktID, TypKontaktuID, ObsahKontaktu) VALUES (" & Odberatel1 & ", 421, N'" & Telefon & "')")
         Next
         Dim Doklad = Insert("DOKLADY_Prijemky", "INSERT INTO DOKLADY_Prijemky (ID_Typ, Datum, ID_Dodavatel, ID_DruhVydeje) VALUES (2, getdate(), " & Odberatel1 & ", 1)")
         For Each Radek In {"2, 5, 100", "0, 5, 0"}
@@ -247,7 +248,7 @@ Public Class StatistikyPrehledTests
                 Core.[Shared].ErrorHandler.IsUiEnabled = False
             End Try
             Dim Grd = Find(Of UltraGrid)(Sestava, "Grd")
-            Assert.Equal(100.0, CDbl(Enumerable.Range(0, Grd.Rows.Count).Select(Function(i) Grd.Rows(i)).First(Function(r) CInt(r.Cells("ID").Value) = Odberatel1).Cells("Obrat").Value))
+            Assert.Equal(100.0, Enumerable.Range(0, Grd.Rows.Count).Select(Function(i) Grd.Rows(i)).Where(Function(r) CInt(r.Cells("ID").Value) = Odberatel1).Sum(Function(r) CDbl(r.Cells("Obrat").Value)))
         End Using
     End Sub
 

@@ -108,7 +108,7 @@ Public Class odberatele_Obraty
                              "           LEFT JOIN" & _
                              "           a_Ciselnik_AnoNe ON SEZNAM_FIREM.Archivace = a_Ciselnik_AnoNe.ID" & _
                              "           LEFT JOIN" & _
-                             "           std_Kontakt ON SEZNAM_FIREM.ID = std_Kontakt.KontaktID" & _
+                             "           (SELECT KontaktID, MIN(ObsahKontaktu) AS ObsahKontaktu FROM std_Kontakt GROUP BY KontaktID) std_Kontakt ON SEZNAM_FIREM.ID = std_Kontakt.KontaktID" & _
                              "           LEFT JOIN" & _
                              "           SYSTEM_Kontakty as KontaktyVlastnik ON SEZNAM_FIREM.ID = KontaktyVlastnik.ID" & _
                              "           LEFT JOIN" & _

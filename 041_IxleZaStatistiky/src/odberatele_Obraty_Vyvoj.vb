@@ -59,8 +59,8 @@ Public Class odberatele_Obraty_Vyvoj
         ' whose ID equals ID_Dodavatel. Rows are grouped by week, month and year together, so a
         ' week that spans two months gives two rows with the same Tyden. DATEPART(wk) follows the
         ' server's DATEFIRST setting and restarts at 1 each year. The LEFT JOIN to std_Kontakt
-        ' gives one row per distinct ObsahKontaktu of a company, and each such row carries that
-        ' company's turnover. The NOLOCK hint lets the read include uncommitted receipt rows. The
+        ' adds one phone of a company (the lowest), so its turnover stays on one row. The NOLOCK
+        ' hint lets the read include uncommitted receipt rows. The
         ' comparison with N'' also drops companies whose name is NULL.
         Dim qry As String = "  SELECT     Vysledek.ID , " & _
            "           Vysledek.Tyden,  " & _
@@ -115,7 +115,7 @@ Public Class odberatele_Obraty_Vyvoj
            "                                                                  a_Ciselnik ON SYSTEM_Kontakty.Stat = a_Ciselnik.ID) SEZNAM_FIREM) SEZNAM_FIREM_2 ON " & _
            "             OBRATY_FIREM.ID_Dodavatel = SEZNAM_FIREM_2.ID " & _
            "       WHERE      (SEZNAM_FIREM_2.Nazev_Firmy <> N'')) Vysledek LEFT OUTER JOIN " & _
-           "           (SELECT DISTINCT KontaktID, ObsahKontaktu FROM std_Kontakt) std_Kontakt ON Vysledek.ID = std_Kontakt.KontaktID " & _
+           "           (SELECT KontaktID, MIN(ObsahKontaktu) AS ObsahKontaktu FROM std_Kontakt GROUP BY KontaktID) std_Kontakt ON Vysledek.ID = std_Kontakt.KontaktID " & _
            "       GROUP BY Vysledek.Tyden, Vysledek.Mesic, Vysledek.Rok, Vysledek.ID, Vysledek.Nazev_Firmy, Vysledek.Adresa_Ulice, Vysledek.Adresa_PSC, " & _
            "                      Vysledek.Adresa_Mesto, Vysledek.Adresa_Okres, Vysledek.Adresa_Kraj, Vysledek.Stat, Vysledek.Stat_Skupina, Vysledek.Je_Odberatel, " & _
            "                     Vysledek.Je_Dodavatel, Vysledek.Cenova_Hladina, std_Kontakt.ObsahKontaktu "
