@@ -229,17 +229,17 @@ Public Class DopravaTests
         Value("INSERT INTO Z_SYSTEM_GLOBAL_SETTING (SET_ID, SET_VALUE) VALUES (300044001, N'C:\Export')")
         Using F = Open()
             Dim Soubor As String = ""
-            ' Czech Post's file is named from the sender number and the next export number; PPL's
-            ' format is shown by no file, so its export says it is not available.
+            ' Czech Post's file is named from the sender number and the next export number; the ČD
+            ' courier's format is shown by no file, so its export says it is not available.
             Dim Texts = Dialogs(Sub() Tool(F, "Export_Spec"), Sub(Dlg)
                                                                   Dim Format = Find(Of UltraComboEditor)(Dlg, "Cbo_Format")
                                                                   Format.Value = Core.Doprava.Enums.Dopravci.CzechPost_DR
                                                                   Soubor = Find(Of Control)(Dlg, "TxtUmisteni").Text
-                                                                  Format.Value = Core.Doprava.Enums.Dopravci.PPL
+                                                                  Format.Value = Core.Doprava.Enums.Dopravci.cd_kurier
                                                                   Find(Of Button)(Dlg, "BtnOK").PerformClick()
                                                               End Sub, Answer(DialogResult.OK))
             Assert.Equal("C:\Export\k1007234.t56", Soubor)
-            Assert.Contains("PPL není k dispozici", Texts(1))
+            Assert.Contains("cd_kurier není k dispozici", Texts(1))
         End Using
     End Sub
 End Class

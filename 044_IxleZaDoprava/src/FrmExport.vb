@@ -60,8 +60,7 @@ Partial Public Class FrmExport
         Dim _File As Core.Doprava.Exporter
 
 
-        ' Neni, cd_kurier and EMS have no branch here, so no Exporter is created for them. The
-        ' sending steps below still run for them.
+        ' Neni has no branch here (ValidateForm rejects it), so no Exporter is created for it.
         If (Val(Cbo_Format.SelectedItem.DataValue) = Core.Doprava.Enums.Dopravci.PPL) Then
             _File = New Core.Doprava.Exporter(Core.Doprava.Enums.Dopravci.PPL, TxtUmisteni.Text, iGrd)
         ElseIf (Val(Cbo_Format.SelectedItem.DataValue) = Core.Doprava.Enums.Dopravci.PPL_xml) Then
@@ -72,6 +71,10 @@ Partial Public Class FrmExport
             _File = New Core.Doprava.Exporter(Core.Doprava.Enums.Dopravci.Dpd_new, TxtUmisteni.Text, iGrd)
         ElseIf (Val(Cbo_Format.SelectedItem.DataValue) = Core.Doprava.Enums.Dopravci.Dpd_sk_new) Then
             _File = New Core.Doprava.Exporter(Core.Doprava.Enums.Dopravci.Dpd_sk_new, TxtUmisteni.Text, iGrd)
+        ElseIf (Val(Cbo_Format.SelectedItem.DataValue) = Core.Doprava.Enums.Dopravci.cd_kurier) Then
+            _File = New Core.Doprava.Exporter(Core.Doprava.Enums.Dopravci.cd_kurier, TxtUmisteni.Text, iGrd)
+        ElseIf (Val(Cbo_Format.SelectedItem.DataValue) = Core.Doprava.Enums.Dopravci.EMS) Then
+            _File = New Core.Doprava.Exporter(Core.Doprava.Enums.Dopravci.EMS, TxtUmisteni.Text, iGrd)
         ElseIf (Val(Cbo_Format.SelectedItem.DataValue) = Core.Doprava.Enums.Dopravci.TNT_InNight_CR) Then
             _File = New Core.Doprava.Exporter(Core.Doprava.Enums.Dopravci.TNT_InNight_CR, TxtUmisteni.Text, iGrd)
         ElseIf (Val(Cbo_Format.SelectedItem.DataValue) = Core.Doprava.Enums.Dopravci.TNT_InNight_SK) Then
