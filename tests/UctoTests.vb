@@ -557,15 +557,19 @@ Public Class UctoTests
         Try
             Value("UPDATE UCTO_Predkontace SET IDRadek_Rozvaha=@ID WHERE Cislo='311901'", Pohledavky)
             Value("UPDATE UCTO_Predkontace SET IDRadek_Rozvaha=@ID WHERE Cislo='221901'", Banka)
-            ' An invoice of 1000, 400 of it paid to the bank; the entry of the year before is left out.
-            Value("INSERT INTO UCTO_Denik (Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka) VALUES " &
-                  "('20250610', '311901', '604901', 1000, 1000), ('20250701', '221901', '311901', 400, 400), ('20241231', '311901', '604901', 50, 50)")
+            ' An invoice of 1000, 400 of it paid to the bank, in centre 1; the entry of the year before
+            ' and that of another centre, the statement being made for centre 1, are left out.
+            Value("INSERT INTO UCTO_Denik (Datum, UCT_MD_Raw, UCT_DL_Raw, UCT_MD_Castka, UCT_DL_Castka, ID_Stredisko) VALUES " &
+                  "('20250610', '311901', '604901', 1000, 1000, 1), ('20250701', '221901', '311901', 400, 400, 1), ('20241231', '311901', '604901', 50, 50, 1), " &
+                  "('20250611', '311901', '604901', 70, 70, 2)")
             Using F = Open(New FrmVykazy)
                 Dim Seznam = Find(Of Vykaz_Rozvaha_Seznam)(F, "Vykaz_Rozvaha_Seznam1")
                 WithDialog(Of Add_Rozvaha)(Sub() ClickTool(Seznam, "Nová"),
                                            Sub(Dlg)
                                                Find(Of Ixleza.Controls.IStandardOption)(Dlg, "OptRok").Checked = True
                                                Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboRok").Value = 2025
+                                               Find(Of Ixleza.Controls.IStandardCheckBox)(Dlg, "ChkStredisko").Checked = True
+                                               Find(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(Dlg, "CboStredisko").Value = 1
                                                Find(Of Ixleza.Controls.IStandardButton)(Dlg, "BtnOK").PerformClick()
                                            End Sub)
                 Vykaz = CInt(Value("SELECT max(ID) FROM UCTO_VYKAZ_Rozvaha"))
@@ -696,8 +700,13 @@ Public Class UctoTests
                 Application.DoEvents()
                 Dim Rucni = Find(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(F, "nmZaklady_Dane_A4_A5_ZSRucni")
                 Rucni.Value = 1234.56D
+                ' A document put into section 1 after the statement was made counts in A1 once filtered.
+                Doklady.Add(CInt(Value("INSERT INTO DOKLADY (Cislo_Dokladu, Datum, Datum_ZdanPlneni, ID_Kontakt) VALUES ('FV-KH-A1', getdate(), getdate(), @ID); SELECT SCOPE_IDENTITY()", Partner)))
+                Value("INSERT INTO DOKLADY_DPH (ID_Doklad, Sazba, Zaklad, Dan, SDani) VALUES (@ID, 21, 100, 21, 121); " &
+                      "INSERT INTO UCTO_Kontrolni_Hlaseni_Polozka (ID_Kontrolni_Hlaseni, ID_Sekce, ID_Dokladu) VALUES (" & Hlaseni & ", 1, @ID)", Doklady.Last())
                 Find(Of Ixleza.Controls.IStandardButton)(F, "IStandardButton2").PerformClick()
                 Assert.Equal(1234.56D, CDec(Rucni.Value))
+                Assert.Equal(121D, CDec(Value("SELECT Zaklady_Dane_A1 FROM UCTO_Kontrolni_Hlaseni_Polozka WHERE ID_Sekce=9 AND ID_Kontrolni_Hlaseni=@ID", Hlaseni)))
                 ' The XML export (of a statement with the company's DIC) says it is done only when the
                 ' file is written: not into a missing folder.
                 Value("UPDATE UCTO_Kontrolni_Hlaseni SET DIC='CZ12345678' WHERE ID=@ID", Hlaseni)
