@@ -523,6 +523,9 @@ Public Class PartneriTests
         Assert.True(Konfigurace.CustomOrder)
         Assert.True(Konfigurace.CustomOrder_BasicAllow)
         Assert.Equal({2, 10}, Konfigurace.CustomOrder_BasicConfiguration.Values.Select(Function(r) r.SortIndex))
+        ' A rule without a warehouse cannot be loaded: the caller gets the error, not a half-loaded configuration.
+        Sql("INSERT INTO SYSTEM_Kontakty_SettingsOrder (IDPartner, ActiveRule, IDOrderType, IDStredisko, SortIndex, IDWhsOption, ValidMo, ValidTu, ValidWe, ValidTh, ValidFr, ValidSa, ValidSu) VALUES (@P0, 1, 1, 1, 3, 0, 1, 1, 1, 1, 1, 1, 1)", P)
+        Assert.ThrowsAny(Of Exception)(Function() New Core.Shared.Objednavky.CustomOrderConfiguration(P))
     End Sub
 
     <Fact>

@@ -226,8 +226,8 @@ Namespace Objednavky
         ''' <summary>
         ''' Reads the partner's settings row to find whether custom ordering applies and whose
         ''' settings to use. It then loads the flags and the rules for each order type from that
-        ''' source. The constructor never throws, because any exception is swallowed and the object
-        ''' keeps whatever was set before the failure.
+        ''' source. An error while loading is passed on to the caller, so no half-loaded object is
+        ''' handed out.
         ''' </summary>
         Public Sub New(ByVal IDPartner As Integer)
             iIDPartner = IDPartner
@@ -324,8 +324,7 @@ Namespace Objednavky
                         ' The key is SortIndex, padded with leading zeros, and rule ID joined as a
                         ' string. The SortedList orders it as text, and the padding makes that
                         ' text order follow the numeric SortIndex. A
-                        ' repeated key makes Add throw, and the Catch then ends loading with later
-                        ' rules and order types missing.
+                        ' repeated key makes Add throw, and the constructor passes that error on.
                         iCustomOrder_BasicConfiguration.Add(Format(_Rule.SortIndex, "0000000000") & "_" & _Rule.IDRule, _Rule)
                     Loop
                     Database.Close(dr, cmd)
@@ -355,6 +354,7 @@ Namespace Objednavky
                     Database.Close(dr, cmd)
                 End If
             Catch ex As Exception
+                Throw
             Finally
                 ' Repeats the close so that a reader and command still open after an exception are
                 ' released.
