@@ -108,6 +108,7 @@ Public Class Objednavka
             ImportInfoPrijemce(NewID, IDPrijemce, Partner.IDCurrency(IDKontakt))
 
         Catch ex As Exception
+            Throw
         End Try
 
 
