@@ -71,8 +71,9 @@ Public Class Add_Rozklad
             Database.Close(SqlCmd)
 
         Catch err As Exception
-            ' The error is reported but not rethrown, so the dialog still closes with OK.
+            ' The error is reported and the result reset, so the close is cancelled and the caller never sees OK.
             ErrorHandler.HandleErr(err, System.Reflection.MethodBase.GetCurrentMethod)
+            Me.DialogResult = Windows.Forms.DialogResult.None
         End Try
     End Sub
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
@@ -95,6 +96,7 @@ Public Class Add_Rozklad
             Case Windows.Forms.DialogResult.OK
                 If ValidateForm() Then
                     Ulozit()
+                    If Me.DialogResult = Windows.Forms.DialogResult.None Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
