@@ -1,19 +1,19 @@
 Module API
     Public Declare Function GetWindowLong Lib "user32" Alias _
-        "GetWindowLongA" (ByVal hwnd As Long, _
-        ByVal nIndex As Long) As Long
+        "GetWindowLongA" (ByVal hwnd As Integer, _
+        ByVal nIndex As Integer) As Integer
 
     Public Declare Function SetWindowLong Lib "user32" Alias _
-        "SetWindowLongA" (ByVal hwnd As Long, _
-        ByVal nIndex As Long, _
-        ByVal dwNewLong As Long) As Long
+        "SetWindowLongA" (ByVal hwnd As Integer, _
+        ByVal nIndex As Integer, _
+        ByVal dwNewLong As Integer) As Integer
 
     Public Declare Function CallWindowProc Lib "user32" Alias _
-        "CallWindowProcA" (ByVal lpPrevWndFunc As Long, _
-        ByVal hwnd As Long, _
-        ByVal Msg As Long, _
-        ByVal wParam As Long, _
-        ByVal lParam As Long) As Long
+        "CallWindowProcA" (ByVal lpPrevWndFunc As Integer, _
+        ByVal hwnd As Integer, _
+        ByVal Msg As Integer, _
+        ByVal wParam As Integer, _
+        ByVal lParam As Integer) As Integer
 
     Public Const GWL_WNDPROC As Long = (-4)
     Public Const WM_NCHITTEST As Long = &H84
@@ -25,10 +25,10 @@ Module API
     ''' Let the previous procedure answer first, then report a client-area hit as a caption hit, so
     ''' dragging anywhere in the body moves the window. Other messages pass through unchanged.
     ''' </summary>
-    Public Function WindowProc(ByVal hwnd As Long, _
-        ByVal Msg As Long, _
-        ByVal wParam As Long, _
-        ByVal lParam As Long) As Long
+    Public Function WindowProc(ByVal hwnd As Integer, _
+        ByVal Msg As Integer, _
+        ByVal wParam As Integer, _
+        ByVal lParam As Integer) As Integer
 
         Dim xPos, yPos As Long
         On Error Resume Next
