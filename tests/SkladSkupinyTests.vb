@@ -59,22 +59,41 @@ Public Class SkladSkupinyTests
         End Using
     End Sub
 
-    ''' <summary>WHSSTUDIO (right 366, WHSWizard): the checked brand's group comes with its cards' minimum and stock.</summary>
+    ''' <summary>
+    ''' WHSSTUDIO (right 366, WHSWizard): the checked brand's group comes with its cards' minimum and
+    ''' stock; a minimum typed for a warehouse left out of the sync list is not copied to the ones in it.
+    ''' </summary>
     <Fact>
     Public Sub WhsStudio_LoadsGroupsOfCheckedBrand()
         Assert.True(Core.NETCore.Users.AccessRightManager.OveritOpravneni(366))
-        Using F As New IxleZa.Sklad.WHSWizard With {.ModuleKey = "WHSSTUDIO"}
-            F.Show()
-            Application.DoEvents()
-            Dim Vyrobci = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(F, "lstBrands")
-            Vyrobci.Items("T008S").CheckState = CheckState.Checked
-            ' btnNacist is an NButton, a label: a click is its OnClick.
-            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(F, "btnNacist"), {EventArgs.Empty})
-            Dim Grd = Find(Of Core.IxleZaGrid)(F, "GrdData")
-            WaitFor(Function() Radek(Grd, "ID", Skupina) IsNot Nothing)
-            Dim R = Radek(Grd, "ID", Skupina)
-            Assert.Equal(2.0, CDbl(R.Cells("Min_1").Value))
-            Assert.Equal(5.0, CDbl(R.Cells("MJSkladem_1").Value))
-        End Using
+        Dim Sklad = CInt(Value("INSERT INTO PROVOZOVNY_CIS_Sklady (ID_Stredisko, Number, Name, IsMainStock) VALUES (1, N'T008S', N'T008S sklad', 1); SELECT SCOPE_IDENTITY()"))
+        Try
+            Using F As New IxleZa.Sklad.WHSWizard With {.ModuleKey = "WHSSTUDIO"}
+                F.Show()
+                Application.DoEvents()
+                Dim Vyrobci = Find(Of Infragistics.Win.UltraWinListView.UltraListView)(F, "lstBrands")
+                Vyrobci.Items("T008S").CheckState = CheckState.Checked
+                ' btnNacist is an NButton, a label: a click is its OnClick.
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of Control)(F, "btnNacist"), {EventArgs.Empty})
+                Dim Grd = Find(Of Core.IxleZaGrid)(F, "GrdData")
+                WaitFor(Function() Radek(Grd, "ID", Skupina) IsNot Nothing)
+                Dim R = Radek(Grd, "ID", Skupina)
+                Assert.Equal(2.0, CDbl(R.Cells("Min_1").Value))
+                Assert.Equal(5.0, CDbl(R.Cells("MJSkladem_1").Value))
+
+                Find(Of Infragistics.Win.UltraWinListView.UltraListView)(F, "lstSyncGroups").Items("WHS_1").CheckState = CheckState.Checked
+                R.Cells("Min_" & Sklad).Activate()
+                Grd.BeginEdit(True)
+                Grd.EditingControl.Text = "7"
+                ' The grid's CellChange of the key typed (Mono's DataGridView reports no dirty cell).
+                DirectCast(GetType(UltraGrid).GetField("CellChangeEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Grd), EventHandler(Of CellEventArgs)).Invoke(Grd, New CellEventArgs(Grd.ActiveCell))
+                Grd.EndEdit()
+                Application.DoEvents()
+                Assert.Equal(7.0, CDbl(R.Cells("Min_" & Sklad).Value))
+                Assert.Equal(2.0, CDbl(R.Cells("Min_1").Value))
+            End Using
+        Finally
+            Value("DELETE FROM PROVOZOVNY_CIS_Sklady WHERE ID=@ID", Sklad)
+        End Try
     End Sub
 End Class

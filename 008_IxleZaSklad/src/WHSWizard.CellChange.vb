@@ -94,7 +94,8 @@ Partial Public Class WHSWizard
             End If
 
             'Synchronizace
-            If (lstSyncGroups.Items.Exists("WHS_" & _col)) Then
+            ' Only an edit in a warehouse checked in the sync list is copied to the other checked ones.
+            If (lstSyncGroups.CheckedItems.Exists("WHS_" & _col)) Then
                 For Each item As UltraListViewItem In lstSyncGroups.CheckedItems
                     ' Item keys are "WHS_<n>", so "WHS_5" gives 5.
                     Dim _coll As Integer = Val(Split(item.Key, "_")(1))
@@ -148,7 +149,7 @@ Partial Public Class WHSWizard
             End If
 
             'Synchronizace
-            If (lstSyncGroups.Items.Exists("WHS_" & _col)) Then
+            If (lstSyncGroups.CheckedItems.Exists("WHS_" & _col)) Then
                 For Each item As UltraListViewItem In lstSyncGroups.CheckedItems
                     Dim _coll As Integer = Val(Split(item.Key, "_")(1))
                     If Not (_coll = _col) Then
