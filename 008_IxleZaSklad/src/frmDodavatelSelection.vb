@@ -244,7 +244,7 @@ ZMENACITACE:
                 Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Dekomprese souboru metodou ZIP zahájena")
                 Dim zip As New Chilkat.Zip()
                 zip.UnlockComponent("YOUR_CHILKAT_UNLOCK_CODE")
-                zip.OpenZip(LocalPathFileDir & "\" & config.DwnFileStock)
+                zip.OpenZip(LocalPathFileDir & "\" & Filename)
                 Dim dir As String = LocalPathFileDir
                 dir = Replace(dir, "\", "/")
                 Dim lNumExtracted As Integer = 0
@@ -258,6 +258,8 @@ ZMENACITACE:
                     GoTo KONEC
                 End If
                 Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "Dekomprese souboru metodou ZIP dokončena")
+                ' The stock file read below is the one extracted from the archive.
+                Filename = config.DwnFileStockDecomp
             Catch ex As Exception
                 RunImport = False
                 Core.NETCore.Events.UI.AddEvent(Core.NETCore.Events.Enums.EventsPrivate.Obecna, "#ERR# Chyba: Dekomprese souboru zip se nezdařila : " & ex.ToString)
@@ -275,7 +277,7 @@ ZMENACITACE:
             InsStockBatch.ClearBatch()
             ' Encoding.Default is the machine's ANSI code page, so the file must use that code
             ' page for accented text to read correctly. The path uses only the file-name part of
-            ' DwnFileStock.
+            ' DwnFileStock; for a zip archive it is DwnFileStockDecomp, the file's name in the archive.
             Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(LocalPathFileDir & "/" & Filename, System.Text.Encoding.Default)
                 parser.TextFieldType = FileIO.FieldType.Delimited
                 ' The delimiter is fixed to a semicolon; the Oddelovac setting is not read here.
