@@ -55,7 +55,7 @@ Public Class LogisticsTests
         Return False
     End Function
 
-    ''' <summary>Lets the screen's background loads finish (a load still running is not restarted).</summary>
+    ''' <summary>Lets the screen's background loads finish (a load asked for while one runs follows it).</summary>
     Private Shared Sub WaitIdle(F As Form)
         WaitFor(Function() Not Busy(F))
     End Sub
@@ -152,6 +152,9 @@ Public Class LogisticsTests
                 Grid.ClearSelection()
                 Application.DoEvents()
                 WaitIdle(F)
+                ' The north route clicked, then this one while the north's statistics still load.
+                RowOf(Grid, "RouteID", NorthRoute).Selected = True
+                Grid.ClearSelection()
                 Row.Selected = True
                 Application.DoEvents()
                 WaitIdle(F)

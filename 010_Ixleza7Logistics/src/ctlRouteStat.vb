@@ -20,7 +20,7 @@ Public Class ctlRouteStat
     ''' <summary>
     ''' Stores the route and hour offset, then starts all three loaders. The workers read both
     ''' fields when they build their parameters, so another call during a load can change the values
-    ''' a running worker still has to read.
+    ''' a running worker still has to read; that worker then runs again once it completes.
     ''' </summary>
     Public Sub Nacist(ByVal IDDoprava As Integer, ByVal TimeOffset As Integer)
         iIDDoprava = IDDoprava
@@ -32,26 +32,34 @@ Public Class ctlRouteStat
     Private WithEvents BGLoader1 As New BackgroundWorker
     Private WithEvents BGLoader2 As New BackgroundWorker
     Private WithEvents BGLoader3 As New BackgroundWorker
+    ''' <summary>Loaders that were busy when a load was asked for; each runs again once it completes.</summary>
+    Private Znovu As New HashSet(Of BackgroundWorker)
 
     ''' <summary>
-    ''' A chart whose loader is still busy is not restarted, so that chart keeps whatever the
-    ''' earlier run delivers.
+    ''' A chart whose loader is still busy is loaded again once that run completes, and the earlier
+    ''' run's data is not shown.
     ''' </summary>
     Private Sub LoadAsync()
 
         If Not BGLoader2.IsBusy Then
             IChartProgress2.StartProgress()
             BGLoader2.RunWorkerAsync()
+        Else
+            Znovu.Add(BGLoader2)
         End If
 
         If Not BGLoader1.IsBusy Then
             IChartProgress1.StartProgress()
             BGLoader1.RunWorkerAsync()
+        Else
+            Znovu.Add(BGLoader1)
         End If
 
         If Not BGLoader3.IsBusy Then
             IChartProgress3.StartProgress()
             BGLoader3.RunWorkerAsync()
+        Else
+            Znovu.Add(BGLoader3)
         End If
     End Sub
 
@@ -240,6 +248,10 @@ Public Class ctlRouteStat
     ''' be touched directly.
     ''' </summary>
     Private Sub BGLoader1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGLoader1.RunWorkerCompleted
+        If Znovu.Remove(BGLoader1) Then
+            BGLoader1.RunWorkerAsync()
+            Exit Sub
+        End If
         Try
             ' The old data is cleared before the Nothing check, so a failed reload leaves an empty
             ' chart rather than the previous route's values.
@@ -297,6 +309,10 @@ Public Class ctlRouteStat
     ''' abbreviation at the moment the load completes.
     ''' </summary>
     Private Sub BGLoader2_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGLoader2.RunWorkerCompleted
+        If Znovu.Remove(BGLoader2) Then
+            BGLoader2.RunWorkerAsync()
+            Exit Sub
+        End If
         Try
             UC2.ResetData()
             UC2.DataSource = Nothing
@@ -344,6 +360,10 @@ Public Class ctlRouteStat
     ''' Mirrors BGLoader1_RunWorkerCompleted for the recipient count chart.
     ''' </summary>
     Private Sub BGLoader3_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGLoader3.RunWorkerCompleted
+        If Znovu.Remove(BGLoader3) Then
+            BGLoader3.RunWorkerAsync()
+            Exit Sub
+        End If
         Try
             UC3.ResetData()
             UC3.DataSource = Nothing
