@@ -32,7 +32,7 @@ Public Class EDITests
             Value("DELETE FROM " & t & " WHERE ID_Doklad IN (SELECT ID FROM DOKLADY WHERE Cislo_Dokladu LIKE 'EDITEST%')")
         Next
         Value("DELETE FROM DOKLADY WHERE Cislo_Dokladu LIKE 'EDITEST%'")
-        Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy=N'EDITEST partner'; DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'EDITEST'")
+        Value("DELETE FROM SYSTEM_Kontakty WHERE NazevFirmy=N'EDITEST partner'; DELETE FROM SKLAD_Produkty WHERE Kod_Zbozi=N'EDITEST'; DELETE FROM DOKLADY_Prijemky WHERE Cislo LIKE 'EDITEST%'")
         For Each f In Files
             If File.Exists(f) Then File.Delete(f)
         Next
@@ -346,6 +346,17 @@ Public Class EDITests
         For Each f In {Vybrane, Obdobi}
             Assert.Equal({"EDITEST12"}, XDocument.Load(f).Descendants("Invoice").Select(Function(x) x.Attribute("Number").Value))
         Next
+    End Sub
+
+    ''' <summary>
+    ''' ProCAD XML of the delivery notes chosen in 052's list: two notes are both written, each as its DODACI_LIST.
+    ''' </summary>
+    <Fact>
+    Public Sub ProCAD_TheChosenDeliveryNotesAreWritten()
+        Dim IDs = {"EDITEST-DL1", "EDITEST-DL2"}.Select(Function(c) CInt(Value("INSERT INTO DOKLADY_Prijemky (ID_Typ, Cislo, Datum) VALUES (2, '" & c & "', '20260520'); SELECT SCOPE_IDENTITY()"))).ToList
+        Dim Soubor = TempFile(".xml")
+        IxleZa.EDI.Export.ProCAD.DodaciListy.ExportToProcadXML(IDs, Soubor)
+        Assert.Equal({"EDITEST-DL2", "EDITEST-DL1"}, XDocument.Load(Soubor).Descendants("DODACI_LIST").Select(Function(x) x.Element("HLAVICKA").Element("CISLO_DL").Value))
     End Sub
 
     ''' <summary>

@@ -473,12 +473,16 @@ Public Class DeliveryNoteList
             ' how the caller saves the document.
             xDec = rspData.CreateXmlDeclaration("1.0", "WINDOWS-1250", Nothing)
             rspData.AppendChild(xDec)
+            ' A document has one root: a single note is the DODACI_LIST itself, several notes go
+            ' under one DODACI_LISTY.
+            Dim xRoot As XmlNode = rspData
+            If Me.Count > 1 Then xRoot = rspData.AppendChild(rspData.CreateElement("DODACI_LISTY"))
 
             If Me.Count > 0 Then
                 For Each itm As DeliveryNote In Me
                     Dim xDN As XmlElement
                     xDN = rspData.CreateElement("DODACI_LIST")
-                    rspData.AppendChild(xDN)
+                    xRoot.AppendChild(xDN)
 
                     Dim xINFO As XmlElement
                     xINFO = rspData.CreateElement("INFORMATION")
@@ -647,12 +651,14 @@ Public Class DeliveryNoteList
             Dim xDec As XmlDeclaration
             xDec = rspData.CreateXmlDeclaration("1.0", "WINDOWS-1250", Nothing)
             rspData.AppendChild(xDec)
+            Dim xRoot As XmlNode = rspData
+            If Me.Count > 1 Then xRoot = rspData.AppendChild(rspData.CreateElement("DODACI_LISTY"))
 
             If Me.Count > 0 Then
                 For Each itm As DeliveryNote In Me
                     Dim xDN As XmlElement
                     xDN = rspData.CreateElement("DODACI_LIST")
-                    rspData.AppendChild(xDN)
+                    xRoot.AppendChild(xDN)
 
                     Dim xINFO As XmlElement
                     xINFO = rspData.CreateElement("INFORMATION")
