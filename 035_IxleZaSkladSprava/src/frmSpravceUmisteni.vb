@@ -440,18 +440,18 @@ Public Class frmSpravceUmisteni : Inherits Ixleza.Controls.IForm
                     Dim iIDProdukt As Integer
                     iIDProdukt = NETCore.Produkty.UI.GetNew.GetProdukt("", NETCore.Produkty.Enums.TypKarty.Zbozi, Enums.MetodaHledani.Obsahuje, False, False, True, NETCore.Produkty.Enums.FindOptions.Default)
                     If iIDProdukt > 0 Then
-                        Dim iIDSklad As Integer = NETCore.Database.ScalarID("SELECT ID_Sklad FROM SKLAD_CIS_Pozice WHERE ID=@ID", "@ID", Val(Me.grd.Selected.Rows(0).Cells("ID").Value & ""))
+                        ' Only row 0 is used; Set_Tlacitka enables this tool only when exactly
+                        ' one row is selected.
+                        Dim iIDPozice As Integer = Val(Me.grd.Selected.Rows(0).Cells("ID").Value & "")
+                        Dim iIDSklad As Integer = NETCore.Database.ScalarID("SELECT ID_Sklad FROM SKLAD_CIS_Pozice WHERE ID=@ID", "@ID", iIDPozice)
                         If Setting.SettingForSkladProdukty.LocationLevel(iIDSklad) = Setting.SettingForSkladProdukty.WHLocationLevel.Group Then
-                            NETCore.Warehouse.SkladoveKarty.Skupina.AddPozice(Val(Me.grd.Selected.Rows(0).Cells("ID").Value & ""), iIDProdukt, iIDSklad)
+                            NETCore.Warehouse.SkladoveKarty.Skupina.AddPozice(iIDPozice, iIDProdukt, iIDSklad)
                             NETCore.Warehouse.SkladoveKarty.Skupina.UmisteniZjednodusene(iIDProdukt, iIDSklad) = NETCore.Warehouse.SkladoveKarty.Skupina.ZakladniPoziceDoZjednodusenePozice(iIDProdukt, iIDSklad)
                             Me.grd.RefreshRowsSelected(IxlezaGridAsyncUpdater.RowRefreshMode.Full)
                             Exit Select
                         End If
                         Dim iID = NETCore.Produkty.UI.List_Produkty(iIDProdukt, iIDSklad, False, -1, -1)
                         If iID > 0 Then
-                            ' Only row 0 is used; Set_Tlacitka enables this tool only when exactly
-                            ' one row is selected.
-                            Dim iIDPozice As Integer = Val(Me.grd.Selected.Rows(0).Cells("ID").Value & "")
                             Dim iIDSkladove_karty As Integer = NETCore.Warehouse.SkladoveKarty.Karta.GetID(iID, iIDSklad, True)
                             NETCore.Warehouse.SkladoveKarty.Karta.AddPozice(iIDPozice, iIDSkladove_karty)
                             NETCore.Warehouse.SkladoveKarty.Karta.UmisteniZjednodusene(iIDSkladove_karty) = NETCore.Warehouse.SkladoveKarty.Karta.ZakladniPoziceDoZjednodusenePozice(iIDSkladove_karty)
